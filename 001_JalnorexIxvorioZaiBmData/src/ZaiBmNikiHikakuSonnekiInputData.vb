@@ -1,0 +1,124 @@
+Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+
+''' <summary>
+''' 月比較損益入力パラメータデータクラス
+''' </summary>
+''' <remarks>
+''' </remarks>
+''' <history>
+''' </history>
+<ClassVersionAttribute("10.2.0")> _
+Public Class ZaiBmNikiHikakuSonnekiInputData
+	Inherits Framework.Data.ResultData
+
+	' 期間_Fromの月数
+	Private m_TsukisuFrom As Integer
+
+	' 期間_Toの月数
+	Private m_TsukisuTo As Integer
+
+	' 決算仕訳
+	Private m_KessanShiwake As Integer
+
+	' 単位
+	Private m_Tanni As Integer
+
+	' 配賦額設定
+	Private m_HaifuGakuSettei As Integer
+
+	'部門区分 Add 2007/05/10
+	Private m_BumonKbn As Integer
+
+	' Fromの部門コード
+	Private m_FromBumonCode As String = String.Empty
+
+	' Toの部門コード
+	Private m_ToBumonCode As String = String.Empty
+
+	' プロパティ
+	Public Property TsukisuFrom() As Integer
+		Get
+			' There is no range check. The From and To month counts are stored as given, and
+			' nothing here keeps From at or below To.
+			Return m_TsukisuFrom
+		End Get
+		Set(ByVal Value As Integer)
+			m_TsukisuFrom = Value
+		End Set
+	End Property
+
+	' プロパティ
+	Public Property TsukisuTo() As Integer
+		Get
+			Return m_TsukisuTo
+		End Get
+		Set(ByVal Value As Integer)
+			m_TsukisuTo = Value
+		End Set
+	End Property
+
+	' プロパティ
+	Public Property KessanShiwake() As Integer
+		Get
+			Return m_KessanShiwake
+		End Get
+		Set(ByVal Value As Integer)
+			m_KessanShiwake = Value
+		End Set
+	End Property
+
+	' プロパティ
+	Public Property Tanni() As Integer
+		Get
+			Return m_Tanni
+		End Get
+		Set(ByVal Value As Integer)
+			m_Tanni = Value
+		End Set
+	End Property
+
+	' プロパティ
+	Public Property HaifuGakuSettei() As Integer
+		Get
+			' This is an Integer here, while ZaiBmSonnekiInputData holds the same setting as a
+			' Boolean, so a value passed between them needs converting.
+			Return m_HaifuGakuSettei
+		End Get
+		Set(ByVal Value As Integer)
+			m_HaifuGakuSettei = Value
+		End Set
+	End Property
+
+	'部門区分 Add 2007/05/10
+	Public Property BumonKbn() As Integer
+		Get
+			' This reads 0 until set, because Integer fields default to 0.
+			Return m_BumonKbn
+		End Get
+		Set(ByVal Value As Integer)
+			m_BumonKbn = Value
+		End Set
+	End Property
+
+	' プロパティ
+	Public Property FromBumonCode() As String
+		Get
+			' The field starts as String.Empty, not Nothing, so a reader gets an empty code
+			' until one is set. Assigning Nothing is not blocked and would undo that.
+			Return m_FromBumonCode
+		End Get
+		Set(ByVal Value As String)
+			m_FromBumonCode = Value
+		End Set
+	End Property
+
+	' プロパティ
+	Public Property ToBumonCode() As String
+		Get
+			Return m_ToBumonCode
+		End Get
+		Set(ByVal Value As String)
+			m_ToBumonCode = Value
+		End Set
+	End Property
+End Class

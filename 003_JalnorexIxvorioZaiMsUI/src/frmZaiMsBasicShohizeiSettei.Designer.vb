@@ -1,0 +1,67 @@
+Partial Class frmZaiMsBasicShohizeiSettei
+    Inherits Framework.UI.TreePageBase2
+    Friend WithEvents chkJigyoKbn4 As Framework.UI.JalnorexCheckEditor
+    Friend WithEvents chkJigyoKbn5 As Framework.UI.JalnorexCheckEditor
+    Friend WithEvents chkJigyoKbn6 As Framework.UI.JalnorexCheckEditor
+
+    Friend WithEvents txtJigyoName1 As Framework.UI.JalnorexTextEditor
+    Friend WithEvents txtJigyoName2 As Framework.UI.JalnorexTextEditor
+    Friend WithEvents txtJigyoName3 As Framework.UI.JalnorexTextEditor
+    Friend WithEvents txtJigyoName4 As Framework.UI.JalnorexTextEditor
+    Friend WithEvents txtJigyoName5 As Framework.UI.JalnorexTextEditor
+    Friend WithEvents txtJigyoName6 As Framework.UI.JalnorexTextEditor
+    Friend WithEvents gpbDirectDebitKbn As Framework.UI.JalnorexGroupBox
+    Friend WithEvents optDirectDebitKbn0 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optDirectDebitKbn1 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optDirectDebitKbn2 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents gpbShohizeiShoriHoho As Framework.UI.JalnorexGroupBox
+    Friend WithEvents optShohizeiShoriHoho0 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents gpbShohizeiCalcMethodKbn As Framework.UI.JalnorexGroupBox
+    Friend WithEvents optShohizeiCalcMethodKbn0 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optShohizeiCalcMethodKbn1 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optShohizeiCalcMethodKbn2 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optShohizeiCalcMethodKbn3 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents gpbShirekojoAnbunKbn As Framework.UI.JalnorexGroupBox
+    Friend WithEvents optShirekojoAnbunKbn0 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optShirekojoAnbunKbn1 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents gpbShohizeigakuHasuShori As Framework.UI.JalnorexGroupBox
+    Friend WithEvents optShohizeigakuHasuShori0 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents gpbKazeiUriageRitsu As Framework.UI.JalnorexGroupBox
+    Friend WithEvents lblKazeiUriageRitsuPercent As Framework.UI.JalnorexLabel
+    Friend WithEvents txtKazeiUriageRitsu As Framework.UI.JalnorexNumericEditor
+    Friend WithEvents gpbJigyoName As Framework.UI.JalnorexGroupBox
+    Friend WithEvents optShohizeigakuHasuShori2 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optShohizeigakuHasuShori1 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents uclFixGuide As Framework.UI.JalnorexFixGuide
+    Friend WithEvents gpbJigyobunruiHohoKbn As Framework.UI.JalnorexGroupBox
+    Friend WithEvents optJigyobunruiHohoKbn1 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optJigyobunruiHohoKbn0 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optShohizeiShoriHoho1 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optShohizeiShoriHoho2 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents gpbNenIkkatsuKeisanHoho As Framework.UI.JalnorexGroupBox
+    Friend WithEvents optNenIkkatsuKeisanHoho1 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optNenIkkatsuKeisanHoho0 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents gpbShiwakeKazeiCheck As Framework.UI.JalnorexGroupBox
+    Friend WithEvents optShiwakeKazeiCheckLevelKbn2 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optShiwakeKazeiCheckLevelKbn1 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents grpUseBeforeTermNewTax As Framework.UI.JalnorexGroupBox
+    Friend WithEvents optUseBeforeTermNewTax1 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optUseBeforeTermNewTax0 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents flpShohizeiSettei As Framework.UI.JalnorexFlowLayoutPanel
+
+    Friend WithEvents gpbZeinukiOmitZeiShiwakeKbn As Framework.UI.JalnorexGroupBox
+    Friend WithEvents optZeinukiOmitZeiShiwakeKbn1 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optZeinukiOmitZeiShiwakeKbn0 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents pnlNenIkkatsuKeisanHoho As Framework.UI.JalnorexPanel
+    Friend WithEvents pnlNenIkkatsuKeisanType As Framework.UI.JalnorexPanel
+    Friend WithEvents optNenIkkatsuKeisanType0 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optNenIkkatsuKeisanType1 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents uclNenIkkatsuKeisanType As Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents uclNenIkkatsuKeisanHoho As Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents tabInvoceSetting As Framework.UI.JalnorexTabControl
+    Friend WithEvents tabInvoceSettingTabSharedPage As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents tabInvoceSettingTabPage1 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents tabInvoceSettingTabPage2 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents pnlUriageRitsuAndTermNewTax As Framework.UI.JalnorexPanel
+    Friend WithEvents gpbInvoiceKeikasochi As Framework.UI.JalnorexGroupBox
+End Class

@@ -1,0 +1,282 @@
+Imports Jalnorex.Ixvorio.Framework.UI
+Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Ixvorio.Framework.Report.Engine
+Imports Jalnorex.Ixvorio.Zai.Fw.Data
+Imports Jalnorex.Ixvorio.Zai.Fw
+Imports Jalnorex.Ixvorio.Zai.Fw.Report
+Imports Jalnorex.Ixvorio.Zai.Fw.ServiceGateway
+Imports Jalnorex.Ixvorio.Zai.Fw.UI
+Imports Jalnorex.Ixvorio.Zai.Ms.UI.ServiceGateway
+Partial Class frmZaiMsKanjoKamokuGenponOutput
+    Inherits frmZaiFwPrintShijiBase
+
+    Public Sub New()
+        MyBase.New()
+
+        'この呼び出しは Windows フォーム デザイナで必要です。
+        InitializeComponent()
+    End Sub
+
+    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Windows フォーム デザイナで必要です。
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents optOutputStyle1 As JalnorexRadioButton
+    Friend WithEvents optOutputStyle0 As JalnorexRadioButton
+    Friend WithEvents pnlOutputStyle As Framework.UI.JalnorexPanel
+    Friend WithEvents uclOutputStyle As Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+
+    'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。
+    'Windows フォーム デザイナを使用して変更できます。  
+    'コード エディタを使って変更しないでください。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.optOutputStyle1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton()
+        Me.optOutputStyle0 = New Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton()
+        Me.pnlOutputStyle = New Jalnorex.Ixvorio.Framework.UI.JalnorexPanel()
+        Me.uclOutputStyle = New Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwEqualLayoutWithColon()
+        Me.pnlOutputShurui.SuspendLayout()
+        Me.pnlPrintShurui.SuspendLayout()
+        CType(Me.JalnorexGroupBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.pnlDuplex.SuspendLayout()
+        Me.JalnorexPanel1.SuspendLayout()
+        Me.pnlOutputStyle.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'JalnorexFixGuide1
+        '
+        Me.JalnorexFixGuide1.DockPadding.All = 1
+        Me.JalnorexFixGuide1.FixGuideString = ""
+        Me.JalnorexFixGuide1.Location = New System.Drawing.Point(0, 560)
+        Me.JalnorexFixGuide1.Name = "JalnorexFixGuide1"
+        Me.JalnorexFixGuide1.Size = New System.Drawing.Size(1016, 75)
+        Me.JalnorexFixGuide1.TabIndex = 11
+        Me.JalnorexFixGuide1.TabStop = False
+        Me.JalnorexFixGuide1.UseConfirmArea = False
+        '
+        'optPreview
+        '
+        Me.optPreview.Name = "optPreview"
+        '
+        'optExcel
+        '
+        Me.optExcel.Name = "optExcel"
+        '
+        'optDirectPrint
+        '
+        Me.optDirectPrint.Checked = False
+        Me.optDirectPrint.Name = "optDirectPrint"
+        Me.optDirectPrint.TabStop = False
+        '
+        'optDirectPrintA3
+        '
+        Me.optDirectPrintA3.Name = "optDirectPrintA3"
+        '
+        'JalnorexStatusBar1
+        '
+        Me.JalnorexStatusBar1.Name = "JalnorexStatusBar1"
+        '
+        'optFormPrint
+        '
+        Me.optFormPrint.Checked = True
+        Me.optFormPrint.Name = "optFormPrint"
+        Me.optFormPrint.TabStop = True
+        '
+        'optPrintOut
+        '
+        Me.optPrintOut.Name = "optPrintOut"
+        '
+        'optPdf
+        '
+        Me.optPdf.Name = "optPdf"
+        '
+        'pnlOutputShurui
+        '
+        Me.pnlOutputShurui.Name = "pnlOutputShurui"
+        '
+        'pnlPrintShurui
+        '
+        Me.pnlPrintShurui.Location = New System.Drawing.Point(5, 488)
+        Me.pnlPrintShurui.Name = "pnlPrintShurui"
+        Me.pnlPrintShurui.Visible = False
+        '
+        'optAutoDuplex
+        '
+        Me.optAutoDuplex.Name = "optAutoDuplex"
+        '
+        'optSimplex
+        '
+        Me.optSimplex.Name = "optSimplex"
+        '
+        'JalnorexGroupBox1
+        '
+        Me.JalnorexGroupBox1.Name = "JalnorexGroupBox1"
+        '
+        'JalnorexPanel2
+        '
+        Me.JalnorexPanel2.Name = "JalnorexPanel2"
+        '
+        'lblPrint
+        '
+        Me.lblPrint.Name = "lblPrint"
+        '
+        'lblOutput
+        '
+        Me.lblOutput.Name = "lblOutput"
+        '
+        'lblDuplex
+        '
+        Me.lblDuplex.Name = "lblDuplex"
+        '
+        'optMultiPage
+        '
+        Me.optMultiPage.Name = "optMultiPage"
+        '
+        'optManualDuplex
+        '
+        Me.optManualDuplex.Name = "optManualDuplex"
+        '
+        'pnlDuplex
+        '
+        Me.pnlDuplex.Location = New System.Drawing.Point(5, 520)
+        Me.pnlDuplex.Name = "pnlDuplex"
+        Me.pnlDuplex.Visible = False
+        '
+        'lblMultiPage
+        '
+        Me.lblMultiPage.Name = "lblMultiPage"
+        '
+        'optSinglePage
+        '
+        Me.optSinglePage.Name = "optSinglePage"
+        '
+        'lblDuplexColon
+        '
+        Me.lblDuplexColon.Name = "lblDuplexColon"
+        '
+        'btnAllClear
+        '
+        Me.btnAllClear.Name = "btnAllClear"
+        '
+        'JalnorexPanel1
+        '
+        Me.JalnorexPanel1.Location = New System.Drawing.Point(5, 176)
+        Me.JalnorexPanel1.Name = "JalnorexPanel1"
+        '
+        'btnAllSelect
+        '
+        Me.btnAllSelect.Name = "btnAllSelect"
+        '
+        'lblMultiPageColon
+        '
+        Me.lblMultiPageColon.Name = "lblMultiPageColon"
+        '
+        'uclFunction
+        '
+        Me.uclFunction.F10Enabled = False
+        Me.uclFunction.F10KeyText = ""
+        Me.uclFunction.Name = "uclFunction"
+        Me.uclFunction.SF12KeyText = "全終了"
+        '
+        'lblPrintColon
+        '
+        Me.lblPrintColon.Name = "lblPrintColon"
+        '
+        'lblOutputColon
+        '
+        Me.lblOutputColon.Name = "lblOutputColon"
+        '
+        'uclHeader
+        '
+        Me.uclHeader.GyomuName = "01 新エッサム法人用"
+        Me.uclHeader.IsDisplayBtnTodokede = True
+        Me.uclHeader.IsDisplayKomonInfo = False
+        Me.uclHeader.Name = "uclHeader"
+        '
+        'optOutputStyle1
+        '
+        Me.optOutputStyle1.Location = New System.Drawing.Point(240, 4)
+        Me.optOutputStyle1.Name = "optOutputStyle1"
+        Me.optOutputStyle1.Size = New System.Drawing.Size(84, 20)
+        Me.optOutputStyle1.TabIndex = 3
+        Me.optOutputStyle1.Text = "出力する"
+        '
+        'optOutputStyle0
+        '
+        Me.optOutputStyle0.Checked = True
+        Me.optOutputStyle0.Location = New System.Drawing.Point(132, 4)
+        Me.optOutputStyle0.Name = "optOutputStyle0"
+        Me.optOutputStyle0.Size = New System.Drawing.Size(96, 20)
+        Me.optOutputStyle0.TabIndex = 2
+        Me.optOutputStyle0.TabStop = True
+        Me.optOutputStyle0.Text = "出力しない"
+        '
+        'pnlOutputStyle
+        '
+        Me.pnlOutputStyle.Controls.Add(Me.uclOutputStyle)
+        Me.pnlOutputStyle.Controls.Add(Me.optOutputStyle1)
+        Me.pnlOutputStyle.Controls.Add(Me.optOutputStyle0)
+        Me.pnlOutputStyle.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.pnlOutputStyle.Location = New System.Drawing.Point(5, 210)
+        Me.pnlOutputStyle.Name = "pnlOutputStyle"
+        Me.pnlOutputStyle.Size = New System.Drawing.Size(480, 28)
+        Me.pnlOutputStyle.TabIndex = 5
+        Me.pnlOutputStyle.TabStop = True
+        '
+        'uclOutputStyle
+        '
+        Me.uclOutputStyle.Location = New System.Drawing.Point(4, 4)
+        Me.uclOutputStyle.Name = "uclOutputStyle"
+        Me.uclOutputStyle.Size = New System.Drawing.Size(125, 16)
+        Me.uclOutputStyle.TabIndex = 0
+        Me.uclOutputStyle.TabStop = False
+        Me.uclOutputStyle.Text = "未使用科目"
+        '
+        'frmZaiMsKanjoKamokuGenponOutput
+        '
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 12)
+        Me.ClientSize = New System.Drawing.Size(1016, 696)
+        Me.Controls.Add(Me.pnlOutputStyle)
+        Me.Etc1Caption = "部数"
+        Me.Etc1Visible = True
+        Me.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.GroupCode = New String() {"MsKanjoKamokuGenpon"}
+        Me.HikaeVisible = False
+        Me.JimushoHikaeVisible = False
+        Me.JumenVisible = False
+        Me.Name = "frmZaiMsKanjoKamokuGenponOutput"
+        Me.TeishutsuVisible = False
+        Me.Text = "勘定科目一覧表出力"
+        Me.Controls.SetChildIndex(Me.JalnorexStatusBar1, 0)
+        Me.Controls.SetChildIndex(Me.JalnorexPanel1, 0)
+        Me.Controls.SetChildIndex(Me.btnAllClear, 0)
+        Me.Controls.SetChildIndex(Me.pnlDuplex, 0)
+        Me.Controls.SetChildIndex(Me.pnlOutputShurui, 0)
+        Me.Controls.SetChildIndex(Me.JalnorexGroupBox1, 0)
+        Me.Controls.SetChildIndex(Me.pnlPrintShurui, 0)
+        Me.Controls.SetChildIndex(Me.JalnorexPanel2, 0)
+        Me.Controls.SetChildIndex(Me.uclHeader, 0)
+        Me.Controls.SetChildIndex(Me.uclFunction, 0)
+        Me.Controls.SetChildIndex(Me.btnAllSelect, 0)
+        Me.Controls.SetChildIndex(Me.JalnorexFixGuide1, 0)
+        Me.Controls.SetChildIndex(Me.pnlOutputStyle, 0)
+        Me.pnlOutputShurui.ResumeLayout(False)
+        Me.pnlPrintShurui.ResumeLayout(False)
+        CType(Me.JalnorexGroupBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.pnlDuplex.ResumeLayout(False)
+        Me.JalnorexPanel1.ResumeLayout(False)
+        Me.pnlOutputStyle.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class

@@ -1,0 +1,5 @@
+Partial Public Class frmZaiMsShiwakeJishoZaimu2Input
+    Inherits Zai.Fw.UI.frmZaiFwShiwakeInputBase
+
+
+End Class

@@ -1,0 +1,328 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmZaiKsGokiTaihiSonnekiOutput
+    Inherits Jalnorex.Ixvorio.Zai.Fw.Report.frmZaiFwPrintShijiBase
+
+    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Windows フォーム デザイナーで必要です。
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents pnlOutputMonth As Framework.UI.JalnorexPanel
+    Friend WithEvents lblToOutputMonth As Framework.UI.JalnorexLabel
+    Friend WithEvents lblFromToOutputMonth As Framework.UI.JalnorexLabel
+    Friend WithEvents lblFromOutputMonth As Framework.UI.JalnorexLabel
+    Friend WithEvents uclToOutputMonth As Zai.Fw.UI.ZaiFwTsukiAppointTextEditor
+    Friend WithEvents uclFromOutputMonth As Zai.Fw.UI.ZaiFwTsukiAppointTextEditor
+    Friend WithEvents uclOutputMonth As Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents pnlOutputTanni As Framework.UI.JalnorexPanel
+    Friend WithEvents optOutputTanni1 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optOutputTanni0 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents uclOutputTanni As Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents pnlKessanShiwake As Framework.UI.JalnorexPanel
+    Friend WithEvents optKessanShiwake1 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optKessanShiwake0 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents uclKessanShiwake As Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+
+    ''' <summary>
+    ''' Designer は Windows フォーム デザイナーを使ってサポートされる
+    ''' 方法で変更してください。  コード エディターを使って変更しないでください。
+    ''' </summary>
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmZaiKsGokiTaihiSonnekiOutput))
+        Dim appearance1 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim appearance2 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim appearance3 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim appearance4 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Me.pnlOutputMonth = New Framework.UI.JalnorexPanel()
+        Me.lblToOutputMonth = New Framework.UI.JalnorexLabel()
+        Me.lblFromToOutputMonth = New Framework.UI.JalnorexLabel()
+        Me.lblFromOutputMonth = New Framework.UI.JalnorexLabel()
+        Me.uclToOutputMonth = New Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor()
+        Me.uclFromOutputMonth = New Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor()
+        Me.uclOutputMonth = New Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwEqualLayoutWithColon()
+        Me.pnlOutputTanni = New Framework.UI.JalnorexPanel()
+        Me.optOutputTanni1 = New Framework.UI.JalnorexRadioButton()
+        Me.optOutputTanni0 = New Framework.UI.JalnorexRadioButton()
+        Me.uclOutputTanni = New Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwEqualLayoutWithColon()
+        Me.pnlKessanShiwake = New Framework.UI.JalnorexPanel()
+        Me.optKessanShiwake1 = New Framework.UI.JalnorexRadioButton()
+        Me.optKessanShiwake0 = New Framework.UI.JalnorexRadioButton()
+        Me.uclKessanShiwake = New Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwEqualLayoutWithColon()
+        Me.pnlOutputShurui.SuspendLayout()
+        Me.pnlPrintShurui.SuspendLayout()
+        CType(Me.JalnorexGroupBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.pnlDuplex.SuspendLayout()
+        Me.JalnorexPanel1.SuspendLayout()
+        Me.pnlOutputMonth.SuspendLayout()
+        Me.pnlOutputTanni.SuspendLayout()
+        Me.pnlKessanShiwake.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'JalnorexFixGuide1
+        '
+        Me.JalnorexFixGuide1.FixGuideString = resources.GetString("JalnorexFixGuide1.FixGuideString")
+        '
+        'JalnorexPanel2
+        '
+        Me.JalnorexPanel2.Size = New System.Drawing.Size(524, 96)
+        Me.JalnorexPanel2.TabIndex = 9
+        '
+        'optDirectPrint
+        '
+        Me.optDirectPrint.Checked = False
+        Me.optDirectPrint.TabStop = False
+        '
+        'optFormPrint
+        '
+        Me.optFormPrint.Checked = True
+        Me.optFormPrint.TabStop = True
+        '
+        'pnlOutputShurui
+        '
+        Me.pnlOutputShurui.TabIndex = 4
+        '
+        'pnlPrintShurui
+        '
+        Me.pnlPrintShurui.Location = New System.Drawing.Point(512, 176)
+        Me.pnlPrintShurui.Visible = False
+        '
+        'lblOutput
+        '
+        Me.lblOutput.TabIndex = 2
+        '
+        'optMultiPage
+        '
+        Me.optMultiPage.Enabled = True
+        Me.optMultiPage.TabIndex = 4
+        '
+        'JalnorexGroupBox1
+        '
+        appearance1.ForeColor = System.Drawing.Color.Blue
+        Me.JalnorexGroupBox1.HeaderAppearance = appearance1
+        '
+        'pnlDuplex
+        '
+        Me.pnlDuplex.Location = New System.Drawing.Point(512, 208)
+        Me.pnlDuplex.Visible = False
+        '
+        'JalnorexPanel1
+        '
+        Me.JalnorexPanel1.Location = New System.Drawing.Point(5, 176)
+        Me.JalnorexPanel1.TabIndex = 5
+        '
+        'optSinglePage
+        '
+        Me.optSinglePage.Enabled = True
+        Me.optSinglePage.TabIndex = 3
+        '
+        'uclFunction
+        '
+        Me.uclFunction.F6KeyText = "出力様式"
+        Me.uclFunction.SF12KeyText = "全終了"
+        '
+        'uclHeader
+        '
+        Me.uclHeader.IsDisplayBtnTodokede = True
+        '
+        'pnlOutputMonth
+        '
+        Me.pnlOutputMonth.Controls.Add(Me.lblToOutputMonth)
+        Me.pnlOutputMonth.Controls.Add(Me.lblFromToOutputMonth)
+        Me.pnlOutputMonth.Controls.Add(Me.lblFromOutputMonth)
+        Me.pnlOutputMonth.Controls.Add(Me.uclToOutputMonth)
+        Me.pnlOutputMonth.Controls.Add(Me.uclFromOutputMonth)
+        Me.pnlOutputMonth.Controls.Add(Me.uclOutputMonth)
+        Me.pnlOutputMonth.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.pnlOutputMonth.Location = New System.Drawing.Point(5, 210)
+        Me.pnlOutputMonth.Name = "pnlOutputMonth"
+        Me.pnlOutputMonth.Size = New System.Drawing.Size(480, 28)
+        Me.pnlOutputMonth.TabIndex = 6
+        '
+        'lblToOutputMonth
+        '
+        appearance2.TextVAlignAsString = "Middle"
+        Me.lblToOutputMonth.Appearance = appearance2
+        Me.lblToOutputMonth.Location = New System.Drawing.Point(246, 3)
+        Me.lblToOutputMonth.Name = "lblToOutputMonth"
+        Me.lblToOutputMonth.Size = New System.Drawing.Size(20, 24)
+        Me.lblToOutputMonth.TabIndex = 5
+        Me.lblToOutputMonth.Text = "月"
+        '
+        'lblFromToOutputMonth
+        '
+        appearance3.TextVAlignAsString = "Middle"
+        Me.lblFromToOutputMonth.Appearance = appearance3
+        Me.lblFromToOutputMonth.Location = New System.Drawing.Point(187, 3)
+        Me.lblFromToOutputMonth.Name = "lblFromToOutputMonth"
+        Me.lblFromToOutputMonth.Size = New System.Drawing.Size(20, 24)
+        Me.lblFromToOutputMonth.TabIndex = 4
+        Me.lblFromToOutputMonth.Text = "～"
+        '
+        'lblFromOutputMonth
+        '
+        appearance4.TextVAlignAsString = "Middle"
+        Me.lblFromOutputMonth.Appearance = appearance4
+        Me.lblFromOutputMonth.Location = New System.Drawing.Point(162, 3)
+        Me.lblFromOutputMonth.Name = "lblFromOutputMonth"
+        Me.lblFromOutputMonth.Size = New System.Drawing.Size(20, 24)
+        Me.lblFromOutputMonth.TabIndex = 3
+        Me.lblFromOutputMonth.Text = "月"
+        '
+        'uclToOutputMonth
+        '
+        Me.uclToOutputMonth.GuideData = Nothing
+        Me.uclToOutputMonth.Location = New System.Drawing.Point(216, 3)
+        Me.uclToOutputMonth.Modified = False
+        Me.uclToOutputMonth.Name = "uclToOutputMonth"
+        Me.uclToOutputMonth.Size = New System.Drawing.Size(24, 20)
+        Me.uclToOutputMonth.TabIndex = 6
+        Me.uclToOutputMonth.Value = Nothing
+        '
+        'uclFromOutputMonth
+        '
+        Me.uclFromOutputMonth.GuideData = Nothing
+        Me.uclFromOutputMonth.Location = New System.Drawing.Point(132, 3)
+        Me.uclFromOutputMonth.Modified = False
+        Me.uclFromOutputMonth.Name = "uclFromOutputMonth"
+        Me.uclFromOutputMonth.Size = New System.Drawing.Size(24, 20)
+        Me.uclFromOutputMonth.TabIndex = 5
+        Me.uclFromOutputMonth.Value = Nothing
+        '
+        'uclOutputMonth
+        '
+        Me.uclOutputMonth.Location = New System.Drawing.Point(4, 3)
+        Me.uclOutputMonth.Name = "uclOutputMonth"
+        Me.uclOutputMonth.Size = New System.Drawing.Size(125, 24)
+        Me.uclOutputMonth.TabIndex = 3
+        Me.uclOutputMonth.TabStop = False
+        Me.uclOutputMonth.Text = "出力月"
+        '
+        'pnlOutputTanni
+        '
+        Me.pnlOutputTanni.Controls.Add(Me.optOutputTanni1)
+        Me.pnlOutputTanni.Controls.Add(Me.optOutputTanni0)
+        Me.pnlOutputTanni.Controls.Add(Me.uclOutputTanni)
+        Me.pnlOutputTanni.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.pnlOutputTanni.Location = New System.Drawing.Point(5, 278)
+        Me.pnlOutputTanni.Name = "pnlOutputTanni"
+        Me.pnlOutputTanni.Size = New System.Drawing.Size(480, 28)
+        Me.pnlOutputTanni.TabIndex = 8
+        '
+        'optOutputTanni1
+        '
+        Me.optOutputTanni1.Location = New System.Drawing.Point(216, 3)
+        Me.optOutputTanni1.Name = "optOutputTanni1"
+        Me.optOutputTanni1.Size = New System.Drawing.Size(56, 24)
+        Me.optOutputTanni1.TabIndex = 10
+        Me.optOutputTanni1.Text = "千円"
+        '
+        'optOutputTanni0
+        '
+        Me.optOutputTanni0.Checked = True
+        Me.optOutputTanni0.Location = New System.Drawing.Point(132, 3)
+        Me.optOutputTanni0.Name = "optOutputTanni0"
+        Me.optOutputTanni0.Size = New System.Drawing.Size(36, 24)
+        Me.optOutputTanni0.TabIndex = 9
+        Me.optOutputTanni0.TabStop = True
+        Me.optOutputTanni0.Text = "円"
+        '
+        'uclOutputTanni
+        '
+        Me.uclOutputTanni.Location = New System.Drawing.Point(4, 3)
+        Me.uclOutputTanni.Name = "uclOutputTanni"
+        Me.uclOutputTanni.Size = New System.Drawing.Size(125, 24)
+        Me.uclOutputTanni.TabIndex = 0
+        Me.uclOutputTanni.TabStop = False
+        Me.uclOutputTanni.Text = "金額単位"
+        '
+        'pnlKessanShiwake
+        '
+        Me.pnlKessanShiwake.Controls.Add(Me.optKessanShiwake1)
+        Me.pnlKessanShiwake.Controls.Add(Me.optKessanShiwake0)
+        Me.pnlKessanShiwake.Controls.Add(Me.uclKessanShiwake)
+        Me.pnlKessanShiwake.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.pnlKessanShiwake.Location = New System.Drawing.Point(5, 244)
+        Me.pnlKessanShiwake.Name = "pnlKessanShiwake"
+        Me.pnlKessanShiwake.Size = New System.Drawing.Size(480, 28)
+        Me.pnlKessanShiwake.TabIndex = 7
+        '
+        'optKessanShiwake1
+        '
+        Me.optKessanShiwake1.Location = New System.Drawing.Point(216, 3)
+        Me.optKessanShiwake1.Name = "optKessanShiwake1"
+        Me.optKessanShiwake1.Size = New System.Drawing.Size(80, 24)
+        Me.optKessanShiwake1.TabIndex = 8
+        Me.optKessanShiwake1.Text = "含まない"
+        '
+        'optKessanShiwake0
+        '
+        Me.optKessanShiwake0.Checked = True
+        Me.optKessanShiwake0.Location = New System.Drawing.Point(132, 3)
+        Me.optKessanShiwake0.Name = "optKessanShiwake0"
+        Me.optKessanShiwake0.Size = New System.Drawing.Size(56, 24)
+        Me.optKessanShiwake0.TabIndex = 7
+        Me.optKessanShiwake0.TabStop = True
+        Me.optKessanShiwake0.Text = "含む"
+        '
+        'uclKessanShiwake
+        '
+        Me.uclKessanShiwake.Location = New System.Drawing.Point(4, 3)
+        Me.uclKessanShiwake.Name = "uclKessanShiwake"
+        Me.uclKessanShiwake.Size = New System.Drawing.Size(125, 24)
+        Me.uclKessanShiwake.TabIndex = 0
+        Me.uclKessanShiwake.TabStop = False
+        Me.uclKessanShiwake.Text = "決算仕訳"
+        '
+        'frmZaiKsGokiTaihiSonnekiOutput
+        '
+        Me.AutoScaleBaseSize = New System.Drawing.Size(8, 15)
+        Me.ClientSize = New System.Drawing.Size(1016, 696)
+        Me.Controls.Add(Me.pnlOutputTanni)
+        Me.Controls.Add(Me.pnlKessanShiwake)
+        Me.Controls.Add(Me.pnlOutputMonth)
+        Me.Etc1Caption = "部数"
+        Me.Etc1Visible = True
+        Me.GroupCode = New String() {"KsGokiTaihiSonneki"}
+        Me.HikaeVisible = False
+        Me.JimushoHikaeVisible = False
+        Me.JumenVisible = False
+        Me.Name = "frmZaiKsGokiTaihiSonnekiOutput"
+        Me.OutputOrderDirection = Jalnorex.Ixvorio.Framework.Report.Engine.frmFwkPrintShijiBase.Direction.Desc
+        Me.TeishutsuVisible = False
+        Me.Text = "五期対比損益計算書出力"
+        Me.Controls.SetChildIndex(Me.JalnorexPanel1, 0)
+        Me.Controls.SetChildIndex(Me.btnAllClear, 0)
+        Me.Controls.SetChildIndex(Me.pnlDuplex, 0)
+        Me.Controls.SetChildIndex(Me.pnlOutputShurui, 0)
+        Me.Controls.SetChildIndex(Me.JalnorexGroupBox1, 0)
+        Me.Controls.SetChildIndex(Me.pnlPrintShurui, 0)
+        Me.Controls.SetChildIndex(Me.JalnorexPanel2, 0)
+        Me.Controls.SetChildIndex(Me.uclHeader, 0)
+        Me.Controls.SetChildIndex(Me.btnAllSelect, 0)
+        Me.Controls.SetChildIndex(Me.JalnorexStatusBar1, 0)
+        Me.Controls.SetChildIndex(Me.uclFunction, 0)
+        Me.Controls.SetChildIndex(Me.JalnorexFixGuide1, 0)
+        Me.Controls.SetChildIndex(Me.pnlOutputMonth, 0)
+        Me.Controls.SetChildIndex(Me.pnlKessanShiwake, 0)
+        Me.Controls.SetChildIndex(Me.pnlOutputTanni, 0)
+        Me.pnlOutputShurui.ResumeLayout(False)
+        Me.pnlPrintShurui.ResumeLayout(False)
+        CType(Me.JalnorexGroupBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.pnlDuplex.ResumeLayout(False)
+        Me.JalnorexPanel1.ResumeLayout(False)
+        Me.pnlOutputMonth.ResumeLayout(False)
+        Me.pnlOutputTanni.ResumeLayout(False)
+        Me.pnlKessanShiwake.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class

@@ -1,0 +1,254 @@
+Imports Jalnorex.Ixvorio.Framework.DataAccess
+Imports System.Text
+Imports Jalnorex.Ixvorio.Zai.Fw.Data
+
+''' <summary>
+''' Dacクラスです。
+''' </summary>
+''' <remarks>
+''' </remarks>
+Public Class VZaiShiwakeDenpyoOutputDac
+    Inherits ZaiDacBase
+    Implements ZaiDacInterface
+
+#Region "定数"
+#End Region
+
+#Region "プロパティ"
+    ''' <summary>
+    ''' TypeDataSetId.
+    ''' </summary>
+    Public ReadOnly Property TypeDataSetId() As String Implements ZaiDacInterface.TypeDataSetId
+        Get
+            ' Same typed set id as the Input and OutputBase Dacs, so all three views are read
+            ' through VZaiShiwakeDenpyoData.
+            Return "VZaiShiwakeDenpyoData"
+        End Get
+    End Property
+#End Region
+
+#Region "SELECT"
+    ''' <summary>
+    ''' 仕訳伝票を取得します。
+    ''' </summary>
+    ''' <param name="JimushoID">事務所ID</param>
+    ''' <param name="NaibuID">内部ID</param>
+    ''' <param name="con">コネクション</param>
+    ''' <param name="trans">トランザクション</param>
+    ''' <param name="DataVersion">データバージョン</param>
+    ''' <remarks></remarks>
+    ''' <returns>データセット</returns>
+    Public Function SelectInfo(ByVal JimushoID As String, _
+                               ByVal NaibuID As Integer, _
+                               Optional ByVal con As System.Data.SqlClient.SqlConnection = Nothing, _
+                               Optional ByVal trans As System.Data.SqlClient.SqlTransaction = Nothing, _
+                               Optional ByVal DataVersion As Integer = 0) As System.Data.DataSet Implements ZaiDacInterface.SelectInfo
+
+        '''-------------------------------------------------------------------------------------
+        ''' SQLの定義
+        '''-------------------------------------------------------------------------------------
+        Dim Parameters As New DacBase.ParameterCollection
+        ' Every fragment ends in a space so the pieces join into valid SQL.
+        Dim Sql As String = ""
+        Sql += "SELECT * "
+        Sql += "FROM V_ZaiShiwakeDenpyoOutput "
+        Sql += "where JimushoID = @JimushoID "
+        Sql += "AND "
+        Sql += "NaibuID = @NaibuID "
+        Sql += "ORDER BY "
+        Sql += "JimushoID, "
+        ' With both sort keys fixed by the filter, no row order is set for the result.
+        Sql += "NaibuID"
+
+        'パラメータ設定 
+        Parameters.Add("@JimushoID", JimushoID)
+        Parameters.Add("@NaibuID", NaibuID)
+
+        '''-------------------------------------------------------------------------------------
+        ''' SQL文発行用メソッドの呼び出し
+        '''-------------------------------------------------------------------------------------
+        If con Is Nothing Then
+            Return MyBase.ExecSelect(Sql, Parameters, New DacBase.GetDataSet(AddressOf GetVZaiShiwakeDenpyoSet), DataVersion)
+        Else
+            Return MyBase.ExecSelect(con, trans, Sql, Parameters, New DacBase.GetDataSet(AddressOf GetVZaiShiwakeDenpyoSet), DataVersion)
+        End If
+
+    End Function
+
+    ''' <summary>
+    ''' 仕訳伝票を取得します。
+    ''' </summary>
+    ''' <param name="JimushoID">事務所ID</param>
+    ''' <param name="NaibuID">内部ID</param>
+    ''' <param name="SerialNumber">シリアル番号</param>
+    ''' <param name="con">コネクション</param>
+    ''' <param name="trans">トランザクション</param>
+    ''' <param name="DataVersion">データバージョン</param>
+    ''' <returns>データセット</returns>
+    Public Function SelectInfo(ByVal JimushoID As String, _
+                               ByVal NaibuID As Integer, _
+                               ByVal SerialNumber As Integer, _
+                               Optional ByVal con As System.Data.SqlClient.SqlConnection = Nothing, _
+                               Optional ByVal trans As System.Data.SqlClient.SqlTransaction = Nothing, _
+                               Optional ByVal DataVersion As Integer = 0) As System.Data.DataSet
+
+        '''-------------------------------------------------------------------------------------
+        ''' SQLの定義
+        '''-------------------------------------------------------------------------------------
+        Dim Parameters As New DacBase.ParameterCollection
+        Dim Sql As String = ""
+        Sql += "SELECT * "
+        Sql += "FROM V_ZaiShiwakeDenpyoOutput "
+        Sql += "where JimushoID = @JimushoID "
+        Sql += "AND "
+        Sql += "NaibuID = @NaibuID "
+        Sql += "AND "
+        ' Selecting on SerialNumber narrows the result to the rows of one serial within the
+        ' office and NaibuID.
+        Sql += "SerialNumber = @SerialNumber "
+        Sql += "ORDER BY "
+        Sql += "JimushoID, "
+        Sql += "NaibuID, "
+        Sql += "SerialNumber"
+
+        'パラメータ設定 
+        Parameters.Add("@JimushoID", JimushoID)
+        Parameters.Add("@NaibuID", NaibuID)
+        ' A serial passed as Integer lands here; passed as String it goes to the comma-list
+        ' overload.
+        Parameters.Add("@SerialNumber", SerialNumber)
+
+        '''-------------------------------------------------------------------------------------
+        ''' SQL文発行用メソッドの呼び出し
+        '''-------------------------------------------------------------------------------------
+        If con Is Nothing Then
+            Return MyBase.ExecSelect(Sql, Parameters, New DacBase.GetDataSet(AddressOf GetVZaiShiwakeDenpyoSet), DataVersion)
+        Else
+            Return MyBase.ExecSelect(con, trans, Sql, Parameters, New DacBase.GetDataSet(AddressOf GetVZaiShiwakeDenpyoSet), DataVersion)
+        End If
+
+    End Function
+
+    ''' <summary>
+    ''' 仕訳伝票を取得します。
+    ''' </summary>
+    ''' <param name="jimushoID">事務所ID</param>
+    ''' <param name="naibuID">内部ID</param>
+    ''' <param name="serialNumbers">シリアル番号[カンマ区切]</param>
+    ''' <param name="con">コネクション</param>
+    ''' <param name="trans">トランザクション</param>
+    ''' <param name="DataVersion">データバージョン</param>
+    ''' <returns>データセット</returns>
+    Public Function SelectInfo(ByVal jimushoID As String, _
+                               ByVal naibuID As Integer, _
+                               ByVal serialNumbers As String, _
+                               Optional ByVal con As System.Data.SqlClient.SqlConnection = Nothing, _
+                               Optional ByVal trans As System.Data.SqlClient.SqlTransaction = Nothing, _
+                               Optional ByVal DataVersion As Integer = 0) As System.Data.DataSet
+
+        '''-------------------------------------------------------------------------------------
+        ''' SQLの定義
+        '''-------------------------------------------------------------------------------------
+        Dim sql As StringBuilder = New StringBuilder
+        Dim parameters As DacBase.ParameterCollection = New DacBase.ParameterCollection
+
+        ' The declare, insert and select form one batch, and the table variable does not
+        ' outlive it.
+        sql.Append("DECLARE @SerialNumber TABLE (SerialNumber INT);")
+        sql.Append("INSERT @SerialNumber ")
+        ' The INT column forces each split item to convert to INT; a non-numeric item makes
+        ' the call fail.
+        sql.Append("    SELECT * FROM dbo.UF_FwkSplitText(@SerialNumbers);")
+        sql.Append("SELECT  t0.* FROM V_ZaiShiwakeDenpyoOutput AS t0 ")
+        sql.Append("WHERE   t0.JimushoID=@JimushoID AND t0.NaibuID=@NaibuID AND ")
+        ' A repeated serial in the list does not repeat rows, since EXISTS only tests for a
+        ' match.
+        sql.Append("        EXISTS (SELECT * FROM @SerialNumber AS t1 WHERE t1.SerialNumber=t0.SerialNumber) ")
+        sql.Append("ORDER BY t0.JimushoID, t0.NaibuID, t0.SerialNumber;")
+        parameters.Add("@JimushoID", jimushoID)
+        parameters.Add("@NaibuID", naibuID)
+        ' Nothing is turned into an empty string before it reaches the split function.
+        parameters.Add("@SerialNumbers", If(serialNumbers, ""))
+
+        If con Is Nothing Then
+            Return MyBase.ExecSelect(sql.ToString(), parameters, New DacBase.GetDataSet(AddressOf GetVZaiShiwakeDenpyoSet), DataVersion)
+        Else
+            Return MyBase.ExecSelect(con, trans, sql.ToString(), parameters, New DacBase.GetDataSet(AddressOf GetVZaiShiwakeDenpyoSet), DataVersion)
+        End If
+
+    End Function
+
+    ''' <summary>
+    ''' データセットを返します。
+    ''' </summary>
+    ''' <returns>データセット</returns>
+    Private Function GetVZaiShiwakeDenpyoSet() As System.Data.DataSet
+
+        Dim ds As VZaiShiwakeDenpyoData = New VZaiShiwakeDenpyoData()
+        ' Beyond the trailing note, Find, Select and unique constraints on the set compare
+        ' text by case.
+        ds.CaseSensitive = True  ''データセットは大文字小文字を区別します。
+
+        Return ds
+
+    End Function
+#End Region
+
+#Region "INSERT"
+    Public Overrides Function InsertInfo(ByVal ds As System.Data.DataSet, _
+                                         Optional ByVal con As System.Data.SqlClient.SqlConnection = Nothing, _
+                                         Optional ByVal trans As System.Data.SqlClient.SqlTransaction = Nothing, _
+                                         Optional ByVal DataVersion As Integer = 0, _
+                                         Optional ByVal UserID As String = "") As Integer Implements ZaiDacInterface.InsertInfo
+
+        ' The view is read-only through this class; InsertInfo always throws and writes
+        ' nothing.
+        Throw New Exception("Viewに対してInsertは対応していません。")
+
+    End Function
+#End Region
+
+#Region "UPDATE"
+    ''' <summary>
+    ''' Updateです。
+    ''' </summary>
+    ''' <param name="ds">データセット</param>
+    ''' <param name="con">コネクション</param>
+    ''' <param name="trans">トランザクション</param>
+    ''' <param name="DataVersion">データバージョン</param>
+    ''' <returns>更新件数</returns>
+    ''' <remarks></remarks>
+    Public Overrides Function UpdateInfo(ByVal ds As System.Data.DataSet, _
+                                         Optional ByVal con As System.Data.SqlClient.SqlConnection = Nothing, _
+                                         Optional ByVal trans As System.Data.SqlClient.SqlTransaction = Nothing, _
+                                         Optional ByVal DataVersion As Integer = 0, _
+                                         Optional ByVal UserID As String = "") As Integer Implements ZaiDacInterface.UpdateInfo
+        ' Update always throws the same way.
+        Throw New Exception("Viewに対してUpdateは対応していません。")
+
+    End Function
+#End Region
+
+#Region "DELETE"
+    ''' <summary>
+    ''' Deleteです。
+    ''' </summary>
+    ''' <param name="JimushoID">事務所ID</param>
+    ''' <param name="NaibuID">内部ID</param>
+    ''' <param name="con">コネクション</param>
+    ''' <param name="trans">トランザクション</param>
+    ''' <param name="DataVersion">データバージョン</param>
+    ''' <remarks></remarks>
+    Public Function DeleteInfo(ByVal JimushoID As String, _
+                               ByVal NaibuID As Integer, _
+                               Optional ByVal con As System.Data.SqlClient.SqlConnection = Nothing, _
+                               Optional ByVal trans As System.Data.SqlClient.SqlTransaction = Nothing, _
+                               Optional ByVal DataVersion As Integer = 0) As Integer Implements ZaiDacInterface.DeleteInfo
+
+        ' Delete always throws, whatever keys are given.
+        Throw New Exception("Viewに対してDeleteは対応していません。")
+
+    End Function
+#End Region
+
+End Class

@@ -1,0 +1,182 @@
+Option Explicit On
+Option Strict On
+
+Imports Jalnorex.Ixvorio.Framework.DataAccess
+Imports Jalnorex.Ixvorio.Zai.Fw.Data
+Imports System.Text
+Imports System.Data.SqlClient
+
+
+''' <summary>
+''' Data access for M_ZaiFintechBankFileMappingAccount, whose per-office rows carry KamokuNaibuID
+''' and HojoNaibuID.
+''' </summary>
+Public Class ZaiFintechBankFileMappingAccountDac
+    Inherits ZaiDacBase
+    Implements ZaiDacInterface
+
+    Public ReadOnly Property TypeDataSetId() As String Implements ZaiDacInterface.TypeDataSetId
+        Get
+            Return "ZaiFintechBankFileMappingAccountData"
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' 情報を取得する
+    ''' </summary>
+    Public Function SelectInfo(ByVal jimushoID As String, _
+                               ByVal naibuID As Integer, _
+                               Optional ByVal con As SqlConnection = Nothing, _
+                               Optional ByVal trans As SqlTransaction = Nothing, _
+                               Optional ByVal DataVersion As Integer = 0) As DataSet Implements ZaiDacInterface.SelectInfo
+        Dim params As New DacBase.ParameterCollection()
+
+        Dim sql = ""
+        sql &= "SELECT * "
+        sql &= "FROM M_ZaiFintechBankFileMappingAccount "
+        ' One mapping entry is selected, keyed by office plus NaibuID.
+        sql &= "WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID "
+
+        params.Add("@JimushoID", jimushoID)
+        params.Add("@NaibuID", naibuID)
+
+        If con Is Nothing Then
+            Return Me.ExecSelect(sql, params, AddressOf GetZaiFintechBankFileMappingAccountData, DataVersion)
+        Else
+            Return Me.ExecSelect(con, trans, sql, params, AddressOf GetZaiFintechBankFileMappingAccountData, DataVersion)
+        End If
+
+    End Function
+
+    ''' <summary>
+    ''' データセット取得
+    ''' </summary>
+    Private Function GetZaiFintechBankFileMappingAccountData() As DataSet
+
+        Dim data As New ZaiFintechBankFileMappingAccountData()
+        data.CaseSensitive = True
+        Return data
+
+    End Function
+
+    ''' <summary>
+    ''' 新規登録
+    ''' </summary>
+    Public Overrides Function InsertInfo(ByVal ds As DataSet, _
+                                         Optional ByVal con As SqlConnection = Nothing, _
+                                         Optional ByVal trans As SqlTransaction = Nothing, _
+                                         Optional ByVal DataVersion As Integer = 0, _
+                                         Optional ByVal UserID As String = "") As Integer Implements ZaiDacInterface.InsertInfo
+        ' Overrides, so calls through a ZaiDacBase reference also reach this bulk copy path.
+        Return Me.InsertInfoBulkCopy(ds, con, trans, DataVersion, UserID)
+    End Function
+
+    ''' <summary>
+    ''' 更新
+    ''' </summary>
+    Public Overrides Function UpdateInfo(ByVal ds As DataSet, _
+                                         Optional ByVal con As SqlConnection = Nothing, _
+                                         Optional ByVal trans As SqlTransaction = Nothing, _
+                                         Optional ByVal DataVersion As Integer = 0, _
+                                         Optional ByVal UserID As String = "") As Integer Implements ZaiDacInterface.UpdateInfo
+        Return MyBase.UpdateInfo(ds, con, trans, DataVersion, UserID)
+    End Function
+
+    ''' <summary>
+    ''' 削除
+    ''' </summary>
+    Public Function DeleteInfo(ByVal jimushoID As String, _
+                               ByVal naibuID As Integer, _
+                               Optional ByVal con As SqlConnection = Nothing, _
+                               Optional ByVal trans As SqlTransaction = Nothing, _
+                               Optional ByVal DataVersion As Integer = 0) As Integer Implements ZaiDacInterface.DeleteInfo
+
+        Dim params As New DacBase.ParameterCollection
+        params.Add("@JimushoID", jimushoID)
+        params.Add("@NaibuID", naibuID)
+
+        If con Is Nothing Then
+            ' Both office and NaibuID are supplied, and GetDeleteSQL and ExecDelete share this one
+            ' collection.
+            Return Me.ExecDelete(MyBase.GetDeleteSQL(New ZaiFintechBankFileMappingAccountData(), params), params, DataVersion)
+        Else
+            Return Me.ExecDelete(con, trans, MyBase.GetDeleteSQL(New ZaiFintechBankFileMappingAccountData(), params), params, DataVersion)
+        End If
+
+    End Function
+
+    ''' <summary>
+    ''' 銀行口座更新情報存在チェック
+    ''' </summary>
+    Public Function SelectInfoChkKamoku(ByVal jimushoID As String, _
+                                        ByVal naibuID As Integer, _
+                                        ByVal kamokuNaibuID As Integer, _
+                                        Optional ByVal con As SqlConnection = Nothing, _
+                                        Optional ByVal trans As SqlTransaction = Nothing, _
+                                        Optional ByVal dataVersion As Integer = 0) As Integer
+
+        Dim params As New DacBase.ParameterCollection()
+        Dim sql As New StringBuilder()
+
+        ' Counts rows of the entry that still use the account, and a non-zero result means the
+        ' account is in use. COUNT(*) always yields one row, so no match gives 0 rather than an
+        ' empty result.
+        sql.Append("SELECT COUNT(*) ")
+        sql.Append("FROM M_ZaiFintechBankFileMappingAccount ")
+        sql.Append("WHERE JimushoID = @JimushoID ")
+        sql.Append("AND ")
+        sql.Append("NaibuID = @NaibuID ")
+        sql.Append("AND ")
+        sql.Append("KamokuNaibuID = @KamokuNaibuID ")
+        params.Add("@JimushoID", jimushoID)
+        params.Add("@NaibuID", naibuID)
+        params.Add("@KamokuNaibuID", kamokuNaibuID)
+
+        If con Is Nothing Then
+            ' With a connection given, the caller's transaction travels with it, so the count also
+            ' sees changes the caller has not yet committed.
+            Return CInt(Me.ExecScalar(sql.ToString(), params, dataVersion))
+        Else
+            Return CInt(Me.ExecScalar(con, trans, sql.ToString(), params, dataVersion))
+        End If
+
+    End Function
+
+    ''' <summary>
+    ''' 補助科目存在チェック
+    ''' </summary>
+    Public Function SelectInfoChkHojo(ByVal jimushoID As String, _
+                                      ByVal naibuID As Integer, _
+                                      ByVal kamokuNaibuID As Integer, _
+                                      ByVal hojoNaibuID As Integer, _
+                                      Optional ByVal con As SqlConnection = Nothing, _
+                                      Optional ByVal trans As SqlTransaction = Nothing, _
+                                      Optional ByVal dataVersion As Integer = 0) As Integer
+
+        Dim params As New DacBase.ParameterCollection()
+        Dim sql As New StringBuilder()
+
+        sql.Append("SELECT COUNT(*) ")
+        sql.Append("FROM M_ZaiFintechBankFileMappingAccount ")
+        sql.Append("WHERE JimushoID = @JimushoID ")
+        sql.Append("AND ")
+        sql.Append("NaibuID = @NaibuID ")
+        sql.Append("AND ")
+        ' The sub-account is matched only together with its account. The same HojoNaibuID under
+        ' another account is not counted.
+        sql.Append("(KamokuNaibuID = @KamokuNaibuID ")
+        sql.Append("AND HojoNaibuID = @HojoNaibuID) ")
+        params.Add("@JimushoID", jimushoID)
+        params.Add("@NaibuID", naibuID)
+        params.Add("@KamokuNaibuID", kamokuNaibuID)
+        params.Add("@HojoNaibuID", hojoNaibuID)
+
+        If con Is Nothing Then
+            Return CInt(Me.ExecScalar(sql.ToString(), params, dataVersion))
+        Else
+            Return CInt(Me.ExecScalar(con, trans, sql.ToString(), params, dataVersion))
+        End If
+
+    End Function
+
+End Class

@@ -1,0 +1,136 @@
+Imports System
+Imports System.Data.SqlClient
+Imports Jalnorex.Ixvorio.Framework.DataAccess.DacBase
+Imports Jalnorex.Ixvorio.Zai.Fw.Data
+
+''' <summary>
+''' Data access for M_ZaiFintechYosoReverseConvertReceipt, the reverse conversion rules for
+''' receipts.
+''' </summary>
+Public Class ZaiFintechYosoReverseConvertReceiptDac
+    Inherits ZaiDacBase
+    Implements ZaiDacInterface
+
+#Region "プロパティ"
+
+    ''' <summary>
+    ''' データセットID(getter)
+    ''' </summary>
+    Public ReadOnly Property TypeDataSetId() As String Implements ZaiDacInterface.TypeDataSetId
+        Get
+            ' NameOf yields the plain class name, so renaming
+            ' ZaiFintechYosoReverseConvertReceiptData changes this ID.
+            Return NameOf(ZaiFintechYosoReverseConvertReceiptData)
+        End Get
+    End Property
+
+#End Region
+
+#Region "＋データ抽出＋"
+
+    ''' <summary>
+    ''' データを抽出する
+    ''' </summary>
+    ''' <param name="JimushoID">事務所ID</param>
+    ''' <param name="NaibuID">内部id</param>
+    Public Function SelectInfo(ByVal JimushoID As String, _
+                               ByVal NaibuID As Integer, _
+                               Optional ByVal con As SqlConnection = Nothing, _
+                               Optional ByVal trans As SqlTransaction = Nothing, Optional ByVal DataVersion As Integer = 0) As DataSet Implements ZaiDacInterface.SelectInfo
+
+        Dim paramCollection As New ParameterCollection()
+        Dim selectSql As String = ""
+
+        ' This query filters by office alone. Every row of the table with this JimushoID is
+        ' returned, whatever its NaibuID, in no set order.
+        selectSql += "SELECT * "
+        selectSql += "FROM M_ZaiFintechYosoReverseConvertReceipt "
+        selectSql += "where JimushoID = @JimushoID "
+
+
+        ' パラメータを設定
+        paramCollection.Add("@JimushoID", JimushoID)
+
+        ' SQL文を実行 
+        ' IN:SQL文, DataSet, パラメータのコレクション OUT:抽出結果
+        If con Is Nothing Then
+            ' Without a connection the transaction argument is dropped too; trans is passed only
+            ' together with con.
+            Return ExecSelect(selectSql, paramCollection, AddressOf GetZaiFintechYosoreverseConvertReceiptData, DataVersion)
+        Else
+            Return ExecSelect(con, trans, selectSql, paramCollection, AddressOf GetZaiFintechYosoreverseConvertReceiptData, DataVersion)
+        End If
+    End Function
+
+    ''' <summary>
+    ''' データセット定義取得
+    ''' </summary>
+    Private Function GetZaiFintechYosoreverseConvertReceiptData() As DataSet
+
+        Dim sel As New ZaiFintechYosoReverseConvertReceiptData
+        ' CaseSensitive makes string comparisons in this DataSet's Select, filters, sorting and
+        ' unique constraints case-sensitive.
+        sel.CaseSensitive = True
+
+        Return sel
+    End Function
+
+#End Region
+
+#Region "＋データ挿入＋"
+
+    ''' <summary>
+    ''' データを挿入
+    ''' </summary>
+    Public Overrides Function InsertInfo(ByVal ds As DataSet, Optional ByVal con As SqlConnection = Nothing, Optional ByVal trans As SqlTransaction = Nothing, Optional ByVal DataVersion As Integer = 0, Optional ByVal UserID As String = "") As Integer Implements ZaiDacInterface.InsertInfo
+
+        ' Inserts go through the base class's bulk-copy path rather than MyBase.InsertInfo.
+        Return MyBase.InsertInfoBulkCopy(ds, con, trans, DataVersion, UserID)
+
+    End Function
+
+#End Region
+
+#Region "＋データ更新＋"
+
+    ''' <summary>
+    ''' データを更新する
+    ''' </summary>
+    Public Overrides Function UpdateInfo(ByVal ds As DataSet, Optional ByVal con As SqlConnection = Nothing, Optional ByVal trans As SqlTransaction = Nothing, Optional ByVal DataVersion As Integer = 0, Optional ByVal UserID As String = "") As Integer Implements ZaiDacInterface.UpdateInfo
+        ' Overridden only to hold the Implements clause; the base class performs the update.
+        Return MyBase.UpdateInfo(ds, con, trans, DataVersion, UserID)
+    End Function
+
+#End Region
+
+#Region "＋データ削除＋"
+
+    ''' <summary>
+    ''' データを削除する
+    ''' </summary>
+    ''' <param name="JimushoID">事務所ID</param>
+    ''' <param name="NaibuID">内部id</param>
+    Public Function DeleteInfo(ByVal JimushoID As String, _
+                               ByVal NaibuID As Integer, _
+                               Optional ByVal con As SqlConnection = Nothing,
+                               Optional ByVal trans As SqlTransaction = Nothing, Optional ByVal DataVersion As Integer = 0) As Integer Implements ZaiDacInterface.DeleteInfo
+
+        Dim paramCollection As New ParameterCollection()
+
+        ' Unlike SelectInfo, deletion is narrowed by NaibuID as well as JimushoID.
+        paramCollection.Add("@JimushoID", JimushoID)
+        paramCollection.Add("@NaibuID", NaibuID)
+
+        If con Is Nothing Then
+            ' GetDeleteSQL and ExecDelete share this one parameter collection for the statement
+            ' and its values.
+            Return ExecDelete(GetDeleteSQL(New ZaiFintechYosoReverseConvertReceiptData, paramCollection), paramCollection, DataVersion)
+        Else
+            Return ExecDelete(con, trans, GetDeleteSQL(New ZaiFintechYosoReverseConvertReceiptData, paramCollection), paramCollection, DataVersion)
+        End If
+    End Function
+
+#End Region
+
+
+End Class

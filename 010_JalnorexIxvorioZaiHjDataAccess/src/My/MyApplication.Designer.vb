@@ -1,0 +1,11 @@
+Option Strict On
+Option Explicit On
+
+
+Namespace My
+
+    Partial Friend Class MyApplication
+
+    End Class
+
+End Namespace

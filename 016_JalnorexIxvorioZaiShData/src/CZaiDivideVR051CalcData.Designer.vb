@@ -1,0 +1,267 @@
+Partial Public Class CZaiDivideVR051CalcData
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class C_ZaiDivideVR051CalcDataTable
+        Inherits Global.System.Data.TypedTableBase(Of C_ZaiDivideVR051CalcRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnFhyo4_2Kingaku1A = MyBase.Columns("Fhyo4_2Kingaku1A")
+            Me.columnFhyo4_2Kingaku1B = MyBase.Columns("Fhyo4_2Kingaku1B")
+            Me.columnFhyo4_2Kingaku1C = MyBase.Columns("Fhyo4_2Kingaku1C")
+            Me.columnFhyo4_2Kingaku1_1A = MyBase.Columns("Fhyo4_2Kingaku1_1A")
+            Me.columnFhyo4_2Kingaku1_1B = MyBase.Columns("Fhyo4_2Kingaku1_1B")
+            Me.columnFhyo4_2Kingaku1_1C = MyBase.Columns("Fhyo4_2Kingaku1_1C")
+            Me.columnFhyo4_1Kingaku1D = MyBase.Columns("Fhyo4_1Kingaku1D")
+            Me.columnFhyo4_1Kingaku1E = MyBase.Columns("Fhyo4_1Kingaku1E")
+            Me.columnFhyo4_1Kingaku1_1D = MyBase.Columns("Fhyo4_1Kingaku1_1D")
+            Me.columnFhyo4_1Kingaku1_1E = MyBase.Columns("Fhyo4_1Kingaku1_1E")
+            Me.columnShinkokushoKani_KaniKingaku15 = MyBase.Columns("ShinkokushoKani_KaniKingaku15")
+            Me.columnKazeiuriagewariai_Kazeiuriagedaka_Kbn1 = MyBase.Columns("Kazeiuriagewariai_Kazeiuriagedaka_Kbn1")
+            Me.columnKazeiuriagewariai_Kazeiuriagedaka_Kbn2 = MyBase.Columns("Kazeiuriagewariai_Kazeiuriagedaka_Kbn2")
+            Me.columnKazeiuriagewariai_Kazeiuriagedaka_Kbn3 = MyBase.Columns("Kazeiuriagewariai_Kazeiuriagedaka_Kbn3")
+            Me.columnKazeiuriagewariai_Kazeiuriagedaka_Kbn4 = MyBase.Columns("Kazeiuriagewariai_Kazeiuriagedaka_Kbn4")
+            Me.columnKazeiuriagewariai_Kazeiuriagedaka_Kbn5 = MyBase.Columns("Kazeiuriagewariai_Kazeiuriagedaka_Kbn5")
+            Me.columnFhyo2_2Kingaku10A = MyBase.Columns("Fhyo2_2Kingaku10A")
+            Me.columnFhyo2_2Kingaku10B = MyBase.Columns("Fhyo2_2Kingaku10B")
+            Me.columnFhyo2_2Kingaku10C = MyBase.Columns("Fhyo2_2Kingaku10C")
+            Me.columnFhyo2_2Kingaku12A = MyBase.Columns("Fhyo2_2Kingaku12A")
+            Me.columnFhyo2_2Kingaku12B = MyBase.Columns("Fhyo2_2Kingaku12B")
+            Me.columnFhyo2_2Kingaku12C = MyBase.Columns("Fhyo2_2Kingaku12C")
+            Me.columnFhyo2_2Kingaku16A = MyBase.Columns("Fhyo2_2Kingaku16A")
+            Me.columnFhyo2_2Kingaku16B = MyBase.Columns("Fhyo2_2Kingaku16B")
+            Me.columnFhyo2_2Kingaku16C = MyBase.Columns("Fhyo2_2Kingaku16C")
+            Me.columnFhyo2_2Kingaku19A = MyBase.Columns("Fhyo2_2Kingaku19A")
+            Me.columnFhyo2_2Kingaku19B = MyBase.Columns("Fhyo2_2Kingaku19B")
+            Me.columnFhyo2_2Kingaku19C = MyBase.Columns("Fhyo2_2Kingaku19C")
+            Me.columnFhyo2_2Kingaku20A = MyBase.Columns("Fhyo2_2Kingaku20A")
+            Me.columnFhyo2_2Kingaku20B = MyBase.Columns("Fhyo2_2Kingaku20B")
+            Me.columnFhyo2_2Kingaku20C = MyBase.Columns("Fhyo2_2Kingaku20C")
+            Me.columnFhyo2_1Kingaku10D = MyBase.Columns("Fhyo2_1Kingaku10D")
+            Me.columnFhyo2_1Kingaku10E = MyBase.Columns("Fhyo2_1Kingaku10E")
+            Me.columnFhyo2_1Kingaku12D = MyBase.Columns("Fhyo2_1Kingaku12D")
+            Me.columnFhyo2_1Kingaku12E = MyBase.Columns("Fhyo2_1Kingaku12E")
+            Me.columnFhyo2_1Kingaku16D = MyBase.Columns("Fhyo2_1Kingaku16D")
+            Me.columnFhyo2_1Kingaku16E = MyBase.Columns("Fhyo2_1Kingaku16E")
+            Me.columnFhyo2_1Kingaku19D = MyBase.Columns("Fhyo2_1Kingaku19D")
+            Me.columnFhyo2_1Kingaku19E = MyBase.Columns("Fhyo2_1Kingaku19E")
+            Me.columnFhyo2_1Kingaku20D = MyBase.Columns("Fhyo2_1Kingaku20D")
+            Me.columnFhyo2_1Kingaku20E = MyBase.Columns("Fhyo2_1Kingaku20E")
+            Me.columnFhyo1_2Kingaku1A = MyBase.Columns("Fhyo1_2Kingaku1A")
+            Me.columnFhyo1_2Kingaku1B = MyBase.Columns("Fhyo1_2Kingaku1B")
+            Me.columnFhyo1_2Kingaku1C = MyBase.Columns("Fhyo1_2Kingaku1C")
+            Me.columnFhyo1_2Kingaku1_1A = MyBase.Columns("Fhyo1_2Kingaku1_1A")
+            Me.columnFhyo1_2Kingaku1_1B = MyBase.Columns("Fhyo1_2Kingaku1_1B")
+            Me.columnFhyo1_2Kingaku1_1C = MyBase.Columns("Fhyo1_2Kingaku1_1C")
+            Me.columnFhyo1_2Kingaku2A = MyBase.Columns("Fhyo1_2Kingaku2A")
+            Me.columnFhyo1_2Kingaku2A_Add = MyBase.Columns("Fhyo1_2Kingaku2A_Add")
+            Me.columnFhyo1_2Kingaku2B = MyBase.Columns("Fhyo1_2Kingaku2B")
+            Me.columnFhyo1_2Kingaku2B_Add = MyBase.Columns("Fhyo1_2Kingaku2B_Add")
+            Me.columnFhyo1_2Kingaku2C_95Over = MyBase.Columns("Fhyo1_2Kingaku2C_95Over")
+            Me.columnFhyo1_2Kingaku2C_95Over_Add = MyBase.Columns("Fhyo1_2Kingaku2C_95Over_Add")
+            Me.columnFhyo1_2Kingaku2C_95Under = MyBase.Columns("Fhyo1_2Kingaku2C_95Under")
+            Me.columnFhyo1_2Kingaku2C_95Under_Add = MyBase.Columns("Fhyo1_2Kingaku2C_95Under_Add")
+            Me.columnFhyo1_1Kingaku1D = MyBase.Columns("Fhyo1_1Kingaku1D")
+            Me.columnFhyo1_1Kingaku1E = MyBase.Columns("Fhyo1_1Kingaku1E")
+            Me.columnFhyo1_1Kingaku1_1D = MyBase.Columns("Fhyo1_1Kingaku1_1D")
+            Me.columnFhyo1_1Kingaku1_1E = MyBase.Columns("Fhyo1_1Kingaku1_1E")
+            Me.columnFhyo1_1Kingaku2D = MyBase.Columns("Fhyo1_1Kingaku2D")
+            Me.columnFhyo1_1Kingaku2D_Add = MyBase.Columns("Fhyo1_1Kingaku2D_Add")
+            Me.columnFhyo1_1Kingaku2E_95Over = MyBase.Columns("Fhyo1_1Kingaku2E_95Over")
+            Me.columnFhyo1_1Kingaku2E_95Over_Add = MyBase.Columns("Fhyo1_1Kingaku2E_95Over_Add")
+            Me.columnFhyo1_1Kingaku2E_95Under = MyBase.Columns("Fhyo1_1Kingaku2E_95Under")
+            Me.columnFhyo1_1Kingaku2E_95Under_Add = MyBase.Columns("Fhyo1_1Kingaku2E_95Under_Add")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnFhyo4_2Kingaku1A = New Global.System.Data.DataColumn("Fhyo4_2Kingaku1A", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo4_2Kingaku1A)
+            Me.columnFhyo4_2Kingaku1B = New Global.System.Data.DataColumn("Fhyo4_2Kingaku1B", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo4_2Kingaku1B)
+            Me.columnFhyo4_2Kingaku1C = New Global.System.Data.DataColumn("Fhyo4_2Kingaku1C", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo4_2Kingaku1C)
+            Me.columnFhyo4_2Kingaku1_1A = New Global.System.Data.DataColumn("Fhyo4_2Kingaku1_1A", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo4_2Kingaku1_1A)
+            Me.columnFhyo4_2Kingaku1_1B = New Global.System.Data.DataColumn("Fhyo4_2Kingaku1_1B", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo4_2Kingaku1_1B)
+            Me.columnFhyo4_2Kingaku1_1C = New Global.System.Data.DataColumn("Fhyo4_2Kingaku1_1C", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo4_2Kingaku1_1C)
+            Me.columnFhyo4_1Kingaku1D = New Global.System.Data.DataColumn("Fhyo4_1Kingaku1D", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo4_1Kingaku1D)
+            Me.columnFhyo4_1Kingaku1E = New Global.System.Data.DataColumn("Fhyo4_1Kingaku1E", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo4_1Kingaku1E)
+            Me.columnFhyo4_1Kingaku1_1D = New Global.System.Data.DataColumn("Fhyo4_1Kingaku1_1D", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo4_1Kingaku1_1D)
+            Me.columnFhyo4_1Kingaku1_1E = New Global.System.Data.DataColumn("Fhyo4_1Kingaku1_1E", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo4_1Kingaku1_1E)
+            Me.columnShinkokushoKani_KaniKingaku15 = New Global.System.Data.DataColumn("ShinkokushoKani_KaniKingaku15", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShinkokushoKani_KaniKingaku15)
+            Me.columnKazeiuriagewariai_Kazeiuriagedaka_Kbn1 = New Global.System.Data.DataColumn("Kazeiuriagewariai_Kazeiuriagedaka_Kbn1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKazeiuriagewariai_Kazeiuriagedaka_Kbn1)
+            Me.columnKazeiuriagewariai_Kazeiuriagedaka_Kbn2 = New Global.System.Data.DataColumn("Kazeiuriagewariai_Kazeiuriagedaka_Kbn2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKazeiuriagewariai_Kazeiuriagedaka_Kbn2)
+            Me.columnKazeiuriagewariai_Kazeiuriagedaka_Kbn3 = New Global.System.Data.DataColumn("Kazeiuriagewariai_Kazeiuriagedaka_Kbn3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKazeiuriagewariai_Kazeiuriagedaka_Kbn3)
+            Me.columnKazeiuriagewariai_Kazeiuriagedaka_Kbn4 = New Global.System.Data.DataColumn("Kazeiuriagewariai_Kazeiuriagedaka_Kbn4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKazeiuriagewariai_Kazeiuriagedaka_Kbn4)
+            Me.columnKazeiuriagewariai_Kazeiuriagedaka_Kbn5 = New Global.System.Data.DataColumn("Kazeiuriagewariai_Kazeiuriagedaka_Kbn5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKazeiuriagewariai_Kazeiuriagedaka_Kbn5)
+            Me.columnFhyo2_2Kingaku10A = New Global.System.Data.DataColumn("Fhyo2_2Kingaku10A", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo2_2Kingaku10A)
+            Me.columnFhyo2_2Kingaku10B = New Global.System.Data.DataColumn("Fhyo2_2Kingaku10B", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo2_2Kingaku10B)
+            Me.columnFhyo2_2Kingaku10C = New Global.System.Data.DataColumn("Fhyo2_2Kingaku10C", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo2_2Kingaku10C)
+            Me.columnFhyo2_2Kingaku12A = New Global.System.Data.DataColumn("Fhyo2_2Kingaku12A", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo2_2Kingaku12A)
+            Me.columnFhyo2_2Kingaku12B = New Global.System.Data.DataColumn("Fhyo2_2Kingaku12B", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo2_2Kingaku12B)
+            Me.columnFhyo2_2Kingaku12C = New Global.System.Data.DataColumn("Fhyo2_2Kingaku12C", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo2_2Kingaku12C)
+            Me.columnFhyo2_2Kingaku16A = New Global.System.Data.DataColumn("Fhyo2_2Kingaku16A", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo2_2Kingaku16A)
+            Me.columnFhyo2_2Kingaku16B = New Global.System.Data.DataColumn("Fhyo2_2Kingaku16B", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo2_2Kingaku16B)
+            Me.columnFhyo2_2Kingaku16C = New Global.System.Data.DataColumn("Fhyo2_2Kingaku16C", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo2_2Kingaku16C)
+            Me.columnFhyo2_2Kingaku19A = New Global.System.Data.DataColumn("Fhyo2_2Kingaku19A", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo2_2Kingaku19A)
+            Me.columnFhyo2_2Kingaku19B = New Global.System.Data.DataColumn("Fhyo2_2Kingaku19B", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo2_2Kingaku19B)
+            Me.columnFhyo2_2Kingaku19C = New Global.System.Data.DataColumn("Fhyo2_2Kingaku19C", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo2_2Kingaku19C)
+            Me.columnFhyo2_2Kingaku20A = New Global.System.Data.DataColumn("Fhyo2_2Kingaku20A", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo2_2Kingaku20A)
+            Me.columnFhyo2_2Kingaku20B = New Global.System.Data.DataColumn("Fhyo2_2Kingaku20B", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo2_2Kingaku20B)
+            Me.columnFhyo2_2Kingaku20C = New Global.System.Data.DataColumn("Fhyo2_2Kingaku20C", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo2_2Kingaku20C)
+            Me.columnFhyo2_1Kingaku10D = New Global.System.Data.DataColumn("Fhyo2_1Kingaku10D", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo2_1Kingaku10D)
+            Me.columnFhyo2_1Kingaku10E = New Global.System.Data.DataColumn("Fhyo2_1Kingaku10E", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo2_1Kingaku10E)
+            Me.columnFhyo2_1Kingaku12D = New Global.System.Data.DataColumn("Fhyo2_1Kingaku12D", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo2_1Kingaku12D)
+            Me.columnFhyo2_1Kingaku12E = New Global.System.Data.DataColumn("Fhyo2_1Kingaku12E", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo2_1Kingaku12E)
+            Me.columnFhyo2_1Kingaku16D = New Global.System.Data.DataColumn("Fhyo2_1Kingaku16D", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo2_1Kingaku16D)
+            Me.columnFhyo2_1Kingaku16E = New Global.System.Data.DataColumn("Fhyo2_1Kingaku16E", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo2_1Kingaku16E)
+            Me.columnFhyo2_1Kingaku19D = New Global.System.Data.DataColumn("Fhyo2_1Kingaku19D", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo2_1Kingaku19D)
+            Me.columnFhyo2_1Kingaku19E = New Global.System.Data.DataColumn("Fhyo2_1Kingaku19E", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo2_1Kingaku19E)
+            Me.columnFhyo2_1Kingaku20D = New Global.System.Data.DataColumn("Fhyo2_1Kingaku20D", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo2_1Kingaku20D)
+            Me.columnFhyo2_1Kingaku20E = New Global.System.Data.DataColumn("Fhyo2_1Kingaku20E", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo2_1Kingaku20E)
+            Me.columnFhyo1_2Kingaku1A = New Global.System.Data.DataColumn("Fhyo1_2Kingaku1A", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo1_2Kingaku1A)
+            Me.columnFhyo1_2Kingaku1B = New Global.System.Data.DataColumn("Fhyo1_2Kingaku1B", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo1_2Kingaku1B)
+            Me.columnFhyo1_2Kingaku1C = New Global.System.Data.DataColumn("Fhyo1_2Kingaku1C", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo1_2Kingaku1C)
+            Me.columnFhyo1_2Kingaku1_1A = New Global.System.Data.DataColumn("Fhyo1_2Kingaku1_1A", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo1_2Kingaku1_1A)
+            Me.columnFhyo1_2Kingaku1_1B = New Global.System.Data.DataColumn("Fhyo1_2Kingaku1_1B", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo1_2Kingaku1_1B)
+            Me.columnFhyo1_2Kingaku1_1C = New Global.System.Data.DataColumn("Fhyo1_2Kingaku1_1C", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo1_2Kingaku1_1C)
+            Me.columnFhyo1_2Kingaku2A = New Global.System.Data.DataColumn("Fhyo1_2Kingaku2A", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo1_2Kingaku2A)
+            Me.columnFhyo1_2Kingaku2A_Add = New Global.System.Data.DataColumn("Fhyo1_2Kingaku2A_Add", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo1_2Kingaku2A_Add)
+            Me.columnFhyo1_2Kingaku2B = New Global.System.Data.DataColumn("Fhyo1_2Kingaku2B", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo1_2Kingaku2B)
+            Me.columnFhyo1_2Kingaku2B_Add = New Global.System.Data.DataColumn("Fhyo1_2Kingaku2B_Add", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo1_2Kingaku2B_Add)
+            Me.columnFhyo1_2Kingaku2C_95Over = New Global.System.Data.DataColumn("Fhyo1_2Kingaku2C_95Over", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo1_2Kingaku2C_95Over)
+            Me.columnFhyo1_2Kingaku2C_95Over_Add = New Global.System.Data.DataColumn("Fhyo1_2Kingaku2C_95Over_Add", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo1_2Kingaku2C_95Over_Add)
+            Me.columnFhyo1_2Kingaku2C_95Under = New Global.System.Data.DataColumn("Fhyo1_2Kingaku2C_95Under", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo1_2Kingaku2C_95Under)
+            Me.columnFhyo1_2Kingaku2C_95Under_Add = New Global.System.Data.DataColumn("Fhyo1_2Kingaku2C_95Under_Add", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo1_2Kingaku2C_95Under_Add)
+            Me.columnFhyo1_1Kingaku1D = New Global.System.Data.DataColumn("Fhyo1_1Kingaku1D", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo1_1Kingaku1D)
+            Me.columnFhyo1_1Kingaku1E = New Global.System.Data.DataColumn("Fhyo1_1Kingaku1E", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo1_1Kingaku1E)
+            Me.columnFhyo1_1Kingaku1_1D = New Global.System.Data.DataColumn("Fhyo1_1Kingaku1_1D", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo1_1Kingaku1_1D)
+            Me.columnFhyo1_1Kingaku1_1E = New Global.System.Data.DataColumn("Fhyo1_1Kingaku1_1E", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo1_1Kingaku1_1E)
+            Me.columnFhyo1_1Kingaku2D = New Global.System.Data.DataColumn("Fhyo1_1Kingaku2D", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo1_1Kingaku2D)
+            Me.columnFhyo1_1Kingaku2D_Add = New Global.System.Data.DataColumn("Fhyo1_1Kingaku2D_Add", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo1_1Kingaku2D_Add)
+            Me.columnFhyo1_1Kingaku2E_95Over = New Global.System.Data.DataColumn("Fhyo1_1Kingaku2E_95Over", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo1_1Kingaku2E_95Over)
+            Me.columnFhyo1_1Kingaku2E_95Over_Add = New Global.System.Data.DataColumn("Fhyo1_1Kingaku2E_95Over_Add", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo1_1Kingaku2E_95Over_Add)
+            Me.columnFhyo1_1Kingaku2E_95Under = New Global.System.Data.DataColumn("Fhyo1_1Kingaku2E_95Under", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo1_1Kingaku2E_95Under)
+            Me.columnFhyo1_1Kingaku2E_95Under_Add = New Global.System.Data.DataColumn("Fhyo1_1Kingaku2E_95Under_Add", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFhyo1_1Kingaku2E_95Under_Add)
+            Me.CaseSensitive = True
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function NewC_ZaiDivideVR051CalcRow() As C_ZaiDivideVR051CalcRow
+            Return CType(Me.NewRow,C_ZaiDivideVR051CalcRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New C_ZaiDivideVR051CalcRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(C_ZaiDivideVR051CalcRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent C_ZaiDivideVR051CalcRowChanged(Me, New C_ZaiDivideVR051CalcRowChangeEvent(CType(e.Row,C_ZaiDivideVR051CalcRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent C_ZaiDivideVR051CalcRowChanging(Me, New C_ZaiDivideVR051CalcRowChangeEvent(CType(e.Row,C_ZaiDivideVR051CalcRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent C_ZaiDivideVR051CalcRowDeleted(Me, New C_ZaiDivideVR051CalcRowChangeEvent(CType(e.Row,C_ZaiDivideVR051CalcRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent C_ZaiDivideVR051CalcRowDeleting(Me, New C_ZaiDivideVR051CalcRowChangeEvent(CType(e.Row,C_ZaiDivideVR051CalcRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub RemoveC_ZaiDivideVR051CalcRow(ByVal row As C_ZaiDivideVR051CalcRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+    End Class
+    
+End Class

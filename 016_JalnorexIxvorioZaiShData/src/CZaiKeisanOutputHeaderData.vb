@@ -1,0 +1,2 @@
+Partial Class CZaiKeisanOutputHeaderData
+End Class

@@ -1,0 +1,2555 @@
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("CZaiShKamokuShukeiData"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
+Partial Public Class CZaiShKamokuShukeiData
+    Inherits Global.System.Data.DataSet
+    
+    Private tableC_ZaiShKamokuShukei As C_ZaiShKamokuShukeiDataTable
+
+    Public Const TypeDataSetId = "CZaiShKamokuShukeiData"
+    
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+        MyBase.New(info, context, false)
+        If (Me.IsBinarySerialized(info, context) = true) Then
+            Me.InitVars(false)
+            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
+            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
+            Return
+        End If
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)),String)
+        If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+            If (Not (ds.Tables("C_ZaiShKamokuShukei")) Is Nothing) Then
+                MyBase.Tables.Add(New C_ZaiShKamokuShukeiDataTable(ds.Tables("C_ZaiShKamokuShukei")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+        End If
+        Me.GetSerializationData(info, context)
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property C_ZaiShKamokuShukei() As C_ZaiShKamokuShukeiDataTable
+        Get
+            Return Me.tableC_ZaiShKamokuShukei
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.BrowsableAttribute(true),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
+    Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+        Get
+            Return Me._schemaSerializationMode
+        End Get
+        Set
+            Me._schemaSerializationMode = value
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+        Get
+            Return MyBase.Tables
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+        Get
+            Return MyBase.Relations
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Sub InitializeDerivedDataSet()
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As CZaiShKamokuShukeiData = CType(MyBase.Clone,CZaiShKamokuShukeiData)
+        cln.InitVars
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeTables() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeRelations() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
+        If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Me.Reset
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXml(reader)
+            If (Not (ds.Tables("C_ZaiShKamokuShukei")) Is Nothing) Then
+                MyBase.Tables.Add(New C_ZaiShKamokuShukeiDataTable(ds.Tables("C_ZaiShKamokuShukei")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXml(reader)
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableC_ZaiShKamokuShukei = CType(MyBase.Tables("C_ZaiShKamokuShukei"),C_ZaiShKamokuShukeiDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableC_ZaiShKamokuShukei) Is Nothing) Then
+                Me.tableC_ZaiShKamokuShukei.InitVars
+            End If
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub InitClass()
+        Me.DataSetName = TypeDataSetId
+        Me.Prefix = ""
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableC_ZaiShKamokuShukei = New C_ZaiShKamokuShukeiDataTable()
+        MyBase.Tables.Add(Me.tableC_ZaiShKamokuShukei)
+        Me.CaseSensitive = true
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeC_ZaiShKamokuShukei() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim ds As CZaiShKamokuShukeiData = New CZaiShKamokuShukeiData()
+        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+        Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+        any.Namespace = ds.Namespace
+        sequence.Items.Add(any)
+        type.Particle = sequence
+        Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+        If xs.Contains(dsSchema.TargetNamespace) Then
+            Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Try 
+                Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                dsSchema.Write(s1)
+                Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                Do While schemas.MoveNext
+                    schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                    s2.SetLength(0)
+                    schema.Write(s2)
+                    If (s1.Length = s2.Length) Then
+                        s1.Position = 0
+                        s2.Position = 0
+                        
+                        Do While ((s1.Position <> s1.Length)  _
+                                    AndAlso (s1.ReadByte = s2.ReadByte))
+                            
+                            
+                        Loop
+                        If (s1.Position = s1.Length) Then
+                            Return type
+                        End If
+                    End If
+                    
+                Loop
+            Finally
+                If (Not (s1) Is Nothing) Then
+                    s1.Close
+                End If
+                If (Not (s2) Is Nothing) Then
+                    s2.Close
+                End If
+            End Try
+        End If
+        xs.Add(dsSchema)
+        Return type
+    End Function
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub C_ZaiShKamokuShukeiRowChangeEventHandler(ByVal sender As Object, ByVal e As C_ZaiShKamokuShukeiRowChangeEvent)
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class C_ZaiShKamokuShukeiDataTable
+        Inherits Global.System.Data.TypedTableBase(Of C_ZaiShKamokuShukeiRow)
+        
+        Private columnHyoKbn As Global.System.Data.DataColumn
+        
+        Private columnGyoRenban As Global.System.Data.DataColumn
+        
+        Private columnNameKakkoL As Global.System.Data.DataColumn
+        
+        Private columnNameKakkoR As Global.System.Data.DataColumn
+        
+        Private columnKasenKbn As Global.System.Data.DataColumn
+        
+        Private columnAmikakeKbn As Global.System.Data.DataColumn
+        
+        Private columnYosoOutputKbn As Global.System.Data.DataColumn
+        
+        Private columnKamokuKbn As Global.System.Data.DataColumn
+        
+        Private columnGokeiKamokuKbn As Global.System.Data.DataColumn
+        
+        Private columnUriageShiireKbn As Global.System.Data.DataColumn
+        
+        Private columnHyojiName As Global.System.Data.DataColumn
+        
+        Private columnKamokuCode As Global.System.Data.DataColumn
+        
+        Private columnHojoCode As Global.System.Data.DataColumn
+        
+        Private columnZogenGaku As Global.System.Data.DataColumn
+        
+        Private columnFukazeiGaku As Global.System.Data.DataColumn
+        
+        Private columnHikazeiGaku As Global.System.Data.DataColumn
+        
+        Private columnYushutsuGaku As Global.System.Data.DataColumn
+        
+        Private columnTokuteiKazeiShiire As Global.System.Data.DataColumn
+        
+        Private columnKazeiTorihikiTotal As Global.System.Data.DataColumn
+        
+        Private columnKazeiTorihiki3percent As Global.System.Data.DataColumn
+        
+        Private columnKazeiTorihiki4percent As Global.System.Data.DataColumn
+        
+        Private columnKazeiTorihiki6_3percent As Global.System.Data.DataColumn
+        
+        Private columnKazeiTorihiki6_24percent As Global.System.Data.DataColumn
+        
+        Private columnKazeiTorihiki7_8percent As Global.System.Data.DataColumn
+        
+        Private columnKazeiKamotsuTotal As Global.System.Data.DataColumn
+        
+        Private columnKazeiKamotsu3percent As Global.System.Data.DataColumn
+        
+        Private columnKazeiKamotsu4percent As Global.System.Data.DataColumn
+        
+        Private columnKazeiKamotsu6_3percent As Global.System.Data.DataColumn
+        
+        Private columnKazeiKamotsu6_24percent As Global.System.Data.DataColumn
+        
+        Private columnKazeiKamotsu7_8percent As Global.System.Data.DataColumn
+        
+        Private columnKazeiShiireTotal As Global.System.Data.DataColumn
+        
+        Private columnKazeiShiire3percent As Global.System.Data.DataColumn
+        
+        Private columnKazeiShiire4percent As Global.System.Data.DataColumn
+        
+        Private columnKazeiShiire6_3percent As Global.System.Data.DataColumn
+        
+        Private columnKazeiShiire6_24percent As Global.System.Data.DataColumn
+        
+        Private columnKazeiShiire7_8percent As Global.System.Data.DataColumn
+        
+        Private columnTokuteiKazeiShiireTotal As Global.System.Data.DataColumn
+        
+        Private columnTokuteiKazeiShiire6_3percent As Global.System.Data.DataColumn
+        
+        Private columnTokuteiKazeiShiire6_24percent As Global.System.Data.DataColumn
+        
+        Private columnTokuteiKazeiShiire7_8percent As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "C_ZaiShKamokuShukei"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HyoKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHyoKbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property GyoRenbanColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGyoRenban
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NameKakkoLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNameKakkoL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NameKakkoRColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNameKakkoR
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KasenKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKasenKbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property AmikakeKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAmikakeKbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property YosoOutputKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnYosoOutputKbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KamokuKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKamokuKbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property GokeiKamokuKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGokeiKamokuKbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UriageShiireKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUriageShiireKbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HyojiNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHyojiName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KamokuCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKamokuCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HojoCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHojoCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ZogenGakuColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZogenGaku
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FukazeiGakuColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFukazeiGaku
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HikazeiGakuColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHikazeiGaku
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property YushutsuGakuColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnYushutsuGaku
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TokuteiKazeiShiireColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTokuteiKazeiShiire
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KazeiTorihikiTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKazeiTorihikiTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KazeiTorihiki3percentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKazeiTorihiki3percent
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KazeiTorihiki4percentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKazeiTorihiki4percent
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KazeiTorihiki6_3percentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKazeiTorihiki6_3percent
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KazeiTorihiki6_24percentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKazeiTorihiki6_24percent
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KazeiTorihiki7_8percentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKazeiTorihiki7_8percent
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KazeiKamotsuTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKazeiKamotsuTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KazeiKamotsu3percentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKazeiKamotsu3percent
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KazeiKamotsu4percentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKazeiKamotsu4percent
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KazeiKamotsu6_3percentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKazeiKamotsu6_3percent
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KazeiKamotsu6_24percentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKazeiKamotsu6_24percent
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KazeiKamotsu7_8percentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKazeiKamotsu7_8percent
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KazeiShiireTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKazeiShiireTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KazeiShiire3percentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKazeiShiire3percent
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KazeiShiire4percentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKazeiShiire4percent
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KazeiShiire6_3percentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKazeiShiire6_3percent
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KazeiShiire6_24percentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKazeiShiire6_24percent
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KazeiShiire7_8percentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKazeiShiire7_8percent
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TokuteiKazeiShiireTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTokuteiKazeiShiireTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TokuteiKazeiShiire6_3percentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTokuteiKazeiShiire6_3percent
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TokuteiKazeiShiire6_24percentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTokuteiKazeiShiire6_24percent
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TokuteiKazeiShiire7_8percentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTokuteiKazeiShiire7_8percent
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As C_ZaiShKamokuShukeiRow
+            Get
+                Return CType(Me.Rows(index),C_ZaiShKamokuShukeiRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event C_ZaiShKamokuShukeiRowChanging As C_ZaiShKamokuShukeiRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event C_ZaiShKamokuShukeiRowChanged As C_ZaiShKamokuShukeiRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event C_ZaiShKamokuShukeiRowDeleting As C_ZaiShKamokuShukeiRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event C_ZaiShKamokuShukeiRowDeleted As C_ZaiShKamokuShukeiRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Sub AddC_ZaiShKamokuShukeiRow(ByVal row As C_ZaiShKamokuShukeiRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Function AddC_ZaiShKamokuShukeiRow( _
+                    ByVal HyoKbn As Integer,  _
+                    ByVal GyoRenban As Integer,  _
+                    ByVal NameKakkoL As String,  _
+                    ByVal NameKakkoR As String,  _
+                    ByVal KasenKbn As String,  _
+                    ByVal AmikakeKbn As String,  _
+                    ByVal YosoOutputKbn As Integer,  _
+                    ByVal KamokuKbn As String,  _
+                    ByVal GokeiKamokuKbn As String,  _
+                    ByVal UriageShiireKbn As String,  _
+                    ByVal HyojiName As String,  _
+                    ByVal KamokuCode As String,  _
+                    ByVal HojoCode As String,  _
+                    ByVal ZogenGaku As Decimal,  _
+                    ByVal FukazeiGaku As Decimal,  _
+                    ByVal HikazeiGaku As Decimal,  _
+                    ByVal YushutsuGaku As Decimal,  _
+                    ByVal TokuteiKazeiShiire As Decimal,  _
+                    ByVal KazeiTorihikiTotal As Decimal,  _
+                    ByVal KazeiTorihiki3percent As Decimal,  _
+                    ByVal KazeiTorihiki4percent As Decimal,  _
+                    ByVal KazeiTorihiki6_3percent As Decimal,  _
+                    ByVal KazeiTorihiki6_24percent As Decimal,  _
+                    ByVal KazeiTorihiki7_8percent As Decimal,  _
+                    ByVal KazeiKamotsuTotal As Decimal,  _
+                    ByVal KazeiKamotsu3percent As Decimal,  _
+                    ByVal KazeiKamotsu4percent As Decimal,  _
+                    ByVal KazeiKamotsu6_3percent As Decimal,  _
+                    ByVal KazeiKamotsu6_24percent As Decimal,  _
+                    ByVal KazeiKamotsu7_8percent As Decimal,  _
+                    ByVal KazeiShiireTotal As Decimal,  _
+                    ByVal KazeiShiire3percent As Decimal,  _
+                    ByVal KazeiShiire4percent As Decimal,  _
+                    ByVal KazeiShiire6_3percent As Decimal,  _
+                    ByVal KazeiShiire6_24percent As Decimal,  _
+                    ByVal KazeiShiire7_8percent As Decimal,  _
+                    ByVal TokuteiKazeiShiireTotal As Decimal,  _
+                    ByVal TokuteiKazeiShiire6_3percent As Decimal,  _
+                    ByVal TokuteiKazeiShiire6_24percent As Decimal,  _
+                    ByVal TokuteiKazeiShiire7_8percent As Decimal) As C_ZaiShKamokuShukeiRow
+            Dim rowC_ZaiShKamokuShukeiRow As C_ZaiShKamokuShukeiRow = CType(Me.NewRow,C_ZaiShKamokuShukeiRow)
+            Dim columnValuesArray() As Object = New Object() {HyoKbn, GyoRenban, NameKakkoL, NameKakkoR, KasenKbn, AmikakeKbn, YosoOutputKbn, KamokuKbn, GokeiKamokuKbn, UriageShiireKbn, HyojiName, KamokuCode, HojoCode, ZogenGaku, FukazeiGaku, HikazeiGaku, YushutsuGaku, TokuteiKazeiShiire, KazeiTorihikiTotal, KazeiTorihiki3percent, KazeiTorihiki4percent, KazeiTorihiki6_3percent, KazeiTorihiki6_24percent, KazeiTorihiki7_8percent, KazeiKamotsuTotal, KazeiKamotsu3percent, KazeiKamotsu4percent, KazeiKamotsu6_3percent, KazeiKamotsu6_24percent, KazeiKamotsu7_8percent, KazeiShiireTotal, KazeiShiire3percent, KazeiShiire4percent, KazeiShiire6_3percent, KazeiShiire6_24percent, KazeiShiire7_8percent, TokuteiKazeiShiireTotal, TokuteiKazeiShiire6_3percent, TokuteiKazeiShiire6_24percent, TokuteiKazeiShiire7_8percent}
+            rowC_ZaiShKamokuShukeiRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowC_ZaiShKamokuShukeiRow)
+            Return rowC_ZaiShKamokuShukeiRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As C_ZaiShKamokuShukeiDataTable = CType(MyBase.Clone,C_ZaiShKamokuShukeiDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New C_ZaiShKamokuShukeiDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnHyoKbn = MyBase.Columns("HyoKbn")
+            Me.columnGyoRenban = MyBase.Columns("GyoRenban")
+            Me.columnNameKakkoL = MyBase.Columns("NameKakkoL")
+            Me.columnNameKakkoR = MyBase.Columns("NameKakkoR")
+            Me.columnKasenKbn = MyBase.Columns("KasenKbn")
+            Me.columnAmikakeKbn = MyBase.Columns("AmikakeKbn")
+            Me.columnYosoOutputKbn = MyBase.Columns("YosoOutputKbn")
+            Me.columnKamokuKbn = MyBase.Columns("KamokuKbn")
+            Me.columnGokeiKamokuKbn = MyBase.Columns("GokeiKamokuKbn")
+            Me.columnUriageShiireKbn = MyBase.Columns("UriageShiireKbn")
+            Me.columnHyojiName = MyBase.Columns("HyojiName")
+            Me.columnKamokuCode = MyBase.Columns("KamokuCode")
+            Me.columnHojoCode = MyBase.Columns("HojoCode")
+            Me.columnZogenGaku = MyBase.Columns("ZogenGaku")
+            Me.columnFukazeiGaku = MyBase.Columns("FukazeiGaku")
+            Me.columnHikazeiGaku = MyBase.Columns("HikazeiGaku")
+            Me.columnYushutsuGaku = MyBase.Columns("YushutsuGaku")
+            Me.columnTokuteiKazeiShiire = MyBase.Columns("TokuteiKazeiShiire")
+            Me.columnKazeiTorihikiTotal = MyBase.Columns("KazeiTorihikiTotal")
+            Me.columnKazeiTorihiki3percent = MyBase.Columns("KazeiTorihiki3percent")
+            Me.columnKazeiTorihiki4percent = MyBase.Columns("KazeiTorihiki4percent")
+            Me.columnKazeiTorihiki6_3percent = MyBase.Columns("KazeiTorihiki6_3percent")
+            Me.columnKazeiTorihiki6_24percent = MyBase.Columns("KazeiTorihiki6_24percent")
+            Me.columnKazeiTorihiki7_8percent = MyBase.Columns("KazeiTorihiki7_8percent")
+            Me.columnKazeiKamotsuTotal = MyBase.Columns("KazeiKamotsuTotal")
+            Me.columnKazeiKamotsu3percent = MyBase.Columns("KazeiKamotsu3percent")
+            Me.columnKazeiKamotsu4percent = MyBase.Columns("KazeiKamotsu4percent")
+            Me.columnKazeiKamotsu6_3percent = MyBase.Columns("KazeiKamotsu6_3percent")
+            Me.columnKazeiKamotsu6_24percent = MyBase.Columns("KazeiKamotsu6_24percent")
+            Me.columnKazeiKamotsu7_8percent = MyBase.Columns("KazeiKamotsu7_8percent")
+            Me.columnKazeiShiireTotal = MyBase.Columns("KazeiShiireTotal")
+            Me.columnKazeiShiire3percent = MyBase.Columns("KazeiShiire3percent")
+            Me.columnKazeiShiire4percent = MyBase.Columns("KazeiShiire4percent")
+            Me.columnKazeiShiire6_3percent = MyBase.Columns("KazeiShiire6_3percent")
+            Me.columnKazeiShiire6_24percent = MyBase.Columns("KazeiShiire6_24percent")
+            Me.columnKazeiShiire7_8percent = MyBase.Columns("KazeiShiire7_8percent")
+            Me.columnTokuteiKazeiShiireTotal = MyBase.Columns("TokuteiKazeiShiireTotal")
+            Me.columnTokuteiKazeiShiire6_3percent = MyBase.Columns("TokuteiKazeiShiire6_3percent")
+            Me.columnTokuteiKazeiShiire6_24percent = MyBase.Columns("TokuteiKazeiShiire6_24percent")
+            Me.columnTokuteiKazeiShiire7_8percent = MyBase.Columns("TokuteiKazeiShiire7_8percent")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnHyoKbn = New Global.System.Data.DataColumn("HyoKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHyoKbn)
+            Me.columnGyoRenban = New Global.System.Data.DataColumn("GyoRenban", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGyoRenban)
+            Me.columnNameKakkoL = New Global.System.Data.DataColumn("NameKakkoL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNameKakkoL)
+            Me.columnNameKakkoR = New Global.System.Data.DataColumn("NameKakkoR", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNameKakkoR)
+            Me.columnKasenKbn = New Global.System.Data.DataColumn("KasenKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKasenKbn)
+            Me.columnAmikakeKbn = New Global.System.Data.DataColumn("AmikakeKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmikakeKbn)
+            Me.columnYosoOutputKbn = New Global.System.Data.DataColumn("YosoOutputKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnYosoOutputKbn)
+            Me.columnKamokuKbn = New Global.System.Data.DataColumn("KamokuKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKamokuKbn)
+            Me.columnGokeiKamokuKbn = New Global.System.Data.DataColumn("GokeiKamokuKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGokeiKamokuKbn)
+            Me.columnUriageShiireKbn = New Global.System.Data.DataColumn("UriageShiireKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUriageShiireKbn)
+            Me.columnHyojiName = New Global.System.Data.DataColumn("HyojiName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHyojiName)
+            Me.columnKamokuCode = New Global.System.Data.DataColumn("KamokuCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKamokuCode)
+            Me.columnHojoCode = New Global.System.Data.DataColumn("HojoCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHojoCode)
+            Me.columnZogenGaku = New Global.System.Data.DataColumn("ZogenGaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZogenGaku)
+            Me.columnFukazeiGaku = New Global.System.Data.DataColumn("FukazeiGaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFukazeiGaku)
+            Me.columnHikazeiGaku = New Global.System.Data.DataColumn("HikazeiGaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHikazeiGaku)
+            Me.columnYushutsuGaku = New Global.System.Data.DataColumn("YushutsuGaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnYushutsuGaku)
+            Me.columnTokuteiKazeiShiire = New Global.System.Data.DataColumn("TokuteiKazeiShiire", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTokuteiKazeiShiire)
+            Me.columnKazeiTorihikiTotal = New Global.System.Data.DataColumn("KazeiTorihikiTotal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKazeiTorihikiTotal)
+            Me.columnKazeiTorihiki3percent = New Global.System.Data.DataColumn("KazeiTorihiki3percent", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKazeiTorihiki3percent)
+            Me.columnKazeiTorihiki4percent = New Global.System.Data.DataColumn("KazeiTorihiki4percent", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKazeiTorihiki4percent)
+            Me.columnKazeiTorihiki6_3percent = New Global.System.Data.DataColumn("KazeiTorihiki6_3percent", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKazeiTorihiki6_3percent)
+            Me.columnKazeiTorihiki6_24percent = New Global.System.Data.DataColumn("KazeiTorihiki6_24percent", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKazeiTorihiki6_24percent)
+            Me.columnKazeiTorihiki7_8percent = New Global.System.Data.DataColumn("KazeiTorihiki7_8percent", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKazeiTorihiki7_8percent)
+            Me.columnKazeiKamotsuTotal = New Global.System.Data.DataColumn("KazeiKamotsuTotal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKazeiKamotsuTotal)
+            Me.columnKazeiKamotsu3percent = New Global.System.Data.DataColumn("KazeiKamotsu3percent", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKazeiKamotsu3percent)
+            Me.columnKazeiKamotsu4percent = New Global.System.Data.DataColumn("KazeiKamotsu4percent", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKazeiKamotsu4percent)
+            Me.columnKazeiKamotsu6_3percent = New Global.System.Data.DataColumn("KazeiKamotsu6_3percent", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKazeiKamotsu6_3percent)
+            Me.columnKazeiKamotsu6_24percent = New Global.System.Data.DataColumn("KazeiKamotsu6_24percent", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKazeiKamotsu6_24percent)
+            Me.columnKazeiKamotsu7_8percent = New Global.System.Data.DataColumn("KazeiKamotsu7_8percent", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKazeiKamotsu7_8percent)
+            Me.columnKazeiShiireTotal = New Global.System.Data.DataColumn("KazeiShiireTotal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKazeiShiireTotal)
+            Me.columnKazeiShiire3percent = New Global.System.Data.DataColumn("KazeiShiire3percent", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKazeiShiire3percent)
+            Me.columnKazeiShiire4percent = New Global.System.Data.DataColumn("KazeiShiire4percent", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKazeiShiire4percent)
+            Me.columnKazeiShiire6_3percent = New Global.System.Data.DataColumn("KazeiShiire6_3percent", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKazeiShiire6_3percent)
+            Me.columnKazeiShiire6_24percent = New Global.System.Data.DataColumn("KazeiShiire6_24percent", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKazeiShiire6_24percent)
+            Me.columnKazeiShiire7_8percent = New Global.System.Data.DataColumn("KazeiShiire7_8percent", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKazeiShiire7_8percent)
+            Me.columnTokuteiKazeiShiireTotal = New Global.System.Data.DataColumn("TokuteiKazeiShiireTotal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTokuteiKazeiShiireTotal)
+            Me.columnTokuteiKazeiShiire6_3percent = New Global.System.Data.DataColumn("TokuteiKazeiShiire6_3percent", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTokuteiKazeiShiire6_3percent)
+            Me.columnTokuteiKazeiShiire6_24percent = New Global.System.Data.DataColumn("TokuteiKazeiShiire6_24percent", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTokuteiKazeiShiire6_24percent)
+            Me.columnTokuteiKazeiShiire7_8percent = New Global.System.Data.DataColumn("TokuteiKazeiShiire7_8percent", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTokuteiKazeiShiire7_8percent)
+            Me.CaseSensitive = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function NewC_ZaiShKamokuShukeiRow() As C_ZaiShKamokuShukeiRow
+            Return CType(Me.NewRow,C_ZaiShKamokuShukeiRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New C_ZaiShKamokuShukeiRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(C_ZaiShKamokuShukeiRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.C_ZaiShKamokuShukeiRowChangedEvent) Is Nothing) Then
+                RaiseEvent C_ZaiShKamokuShukeiRowChanged(Me, New C_ZaiShKamokuShukeiRowChangeEvent(CType(e.Row,C_ZaiShKamokuShukeiRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.C_ZaiShKamokuShukeiRowChangingEvent) Is Nothing) Then
+                RaiseEvent C_ZaiShKamokuShukeiRowChanging(Me, New C_ZaiShKamokuShukeiRowChangeEvent(CType(e.Row,C_ZaiShKamokuShukeiRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.C_ZaiShKamokuShukeiRowDeletedEvent) Is Nothing) Then
+                RaiseEvent C_ZaiShKamokuShukeiRowDeleted(Me, New C_ZaiShKamokuShukeiRowChangeEvent(CType(e.Row,C_ZaiShKamokuShukeiRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.C_ZaiShKamokuShukeiRowDeletingEvent) Is Nothing) Then
+                RaiseEvent C_ZaiShKamokuShukeiRowDeleting(Me, New C_ZaiShKamokuShukeiRowChangeEvent(CType(e.Row,C_ZaiShKamokuShukeiRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub RemoveC_ZaiShKamokuShukeiRow(ByVal row As C_ZaiShKamokuShukeiRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As CZaiShKamokuShukeiData = New CZaiShKamokuShukeiData()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "C_ZaiShKamokuShukeiDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class C_ZaiShKamokuShukeiRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableC_ZaiShKamokuShukei As C_ZaiShKamokuShukeiDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableC_ZaiShKamokuShukei = CType(Me.Table,C_ZaiShKamokuShukeiDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHyoKbn() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.HyoKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.HyoKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HyoKbn() As Integer
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiShKamokuShukei.HyoKbnColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'HyoKbn' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.HyoKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NGyoRenban() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.GyoRenbanColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.GyoRenbanColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property GyoRenban() As Integer
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiShKamokuShukei.GyoRenbanColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'GyoRenban' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.GyoRenbanColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNameKakkoL() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.NameKakkoLColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.NameKakkoLColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property NameKakkoL() As String
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShKamokuShukei.NameKakkoLColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'NameKakkoL' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.NameKakkoLColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNameKakkoR() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.NameKakkoRColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.NameKakkoRColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property NameKakkoR() As String
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShKamokuShukei.NameKakkoRColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'NameKakkoR' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.NameKakkoRColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKasenKbn() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.KasenKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KasenKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KasenKbn() As String
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShKamokuShukei.KasenKbnColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'KasenKbn' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KasenKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NAmikakeKbn() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.AmikakeKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.AmikakeKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property AmikakeKbn() As String
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShKamokuShukei.AmikakeKbnColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'AmikakeKbn' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.AmikakeKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NYosoOutputKbn() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.YosoOutputKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.YosoOutputKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property YosoOutputKbn() As Integer
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiShKamokuShukei.YosoOutputKbnColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'YosoOutputKbn' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.YosoOutputKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKamokuKbn() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.KamokuKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KamokuKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KamokuKbn() As String
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShKamokuShukei.KamokuKbnColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'KamokuKbn' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KamokuKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NGokeiKamokuKbn() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.GokeiKamokuKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.GokeiKamokuKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property GokeiKamokuKbn() As String
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShKamokuShukei.GokeiKamokuKbnColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'GokeiKamokuKbn' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.GokeiKamokuKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NUriageShiireKbn() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.UriageShiireKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.UriageShiireKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property UriageShiireKbn() As String
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShKamokuShukei.UriageShiireKbnColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'UriageShiireKbn' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.UriageShiireKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHyojiName() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.HyojiNameColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.HyojiNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HyojiName() As String
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShKamokuShukei.HyojiNameColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'HyojiName' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.HyojiNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKamokuCode() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.KamokuCodeColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KamokuCodeColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KamokuCode() As String
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShKamokuShukei.KamokuCodeColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'KamokuCode' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KamokuCodeColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHojoCode() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.HojoCodeColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.HojoCodeColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HojoCode() As String
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShKamokuShukei.HojoCodeColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'HojoCode' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.HojoCodeColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZogenGaku() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.ZogenGakuColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.ZogenGakuColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property ZogenGaku() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShKamokuShukei.ZogenGakuColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'ZogenGaku' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.ZogenGakuColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NFukazeiGaku() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.FukazeiGakuColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.FukazeiGakuColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property FukazeiGaku() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShKamokuShukei.FukazeiGakuColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'FukazeiGaku' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.FukazeiGakuColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHikazeiGaku() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.HikazeiGakuColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.HikazeiGakuColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HikazeiGaku() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShKamokuShukei.HikazeiGakuColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'HikazeiGaku' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.HikazeiGakuColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NYushutsuGaku() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.YushutsuGakuColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.YushutsuGakuColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property YushutsuGaku() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShKamokuShukei.YushutsuGakuColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'YushutsuGaku' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.YushutsuGakuColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NTokuteiKazeiShiire() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiireColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiireColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property TokuteiKazeiShiire() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiireColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'TokuteiKazeiShiire' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiireColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKazeiTorihikiTotal() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihikiTotalColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihikiTotalColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KazeiTorihikiTotal() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihikiTotalColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'KazeiTorihikiTotal' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihikiTotalColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKazeiTorihiki3percent() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki3percentColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki3percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KazeiTorihiki3percent() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki3percentColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'KazeiTorihiki3percent' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki3percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKazeiTorihiki4percent() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki4percentColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki4percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KazeiTorihiki4percent() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki4percentColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'KazeiTorihiki4percent' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki4percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKazeiTorihiki6_3percent() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki6_3percentColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki6_3percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KazeiTorihiki6_3percent() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki6_3percentColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'KazeiTorihiki6_3percent' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki6_3percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKazeiTorihiki6_24percent() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki6_24percentColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki6_24percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KazeiTorihiki6_24percent() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki6_24percentColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'KazeiTorihiki6_24percent' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki6_24percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKazeiTorihiki7_8percent() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki7_8percentColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki7_8percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KazeiTorihiki7_8percent() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki7_8percentColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'KazeiTorihiki7_8percent' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki7_8percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKazeiKamotsuTotal() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsuTotalColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsuTotalColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KazeiKamotsuTotal() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsuTotalColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'KazeiKamotsuTotal' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsuTotalColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKazeiKamotsu3percent() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu3percentColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu3percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KazeiKamotsu3percent() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu3percentColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'KazeiKamotsu3percent' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu3percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKazeiKamotsu4percent() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu4percentColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu4percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KazeiKamotsu4percent() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu4percentColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'KazeiKamotsu4percent' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu4percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKazeiKamotsu6_3percent() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu6_3percentColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu6_3percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KazeiKamotsu6_3percent() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu6_3percentColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'KazeiKamotsu6_3percent' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu6_3percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKazeiKamotsu6_24percent() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu6_24percentColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu6_24percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KazeiKamotsu6_24percent() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu6_24percentColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'KazeiKamotsu6_24percent' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu6_24percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKazeiKamotsu7_8percent() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu7_8percentColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu7_8percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KazeiKamotsu7_8percent() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu7_8percentColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'KazeiKamotsu7_8percent' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu7_8percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKazeiShiireTotal() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.KazeiShiireTotalColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiShiireTotalColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KazeiShiireTotal() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShKamokuShukei.KazeiShiireTotalColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'KazeiShiireTotal' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiShiireTotalColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKazeiShiire3percent() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.KazeiShiire3percentColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiShiire3percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KazeiShiire3percent() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShKamokuShukei.KazeiShiire3percentColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'KazeiShiire3percent' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiShiire3percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKazeiShiire4percent() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.KazeiShiire4percentColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiShiire4percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KazeiShiire4percent() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShKamokuShukei.KazeiShiire4percentColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'KazeiShiire4percent' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiShiire4percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKazeiShiire6_3percent() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.KazeiShiire6_3percentColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiShiire6_3percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KazeiShiire6_3percent() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShKamokuShukei.KazeiShiire6_3percentColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'KazeiShiire6_3percent' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiShiire6_3percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKazeiShiire6_24percent() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.KazeiShiire6_24percentColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiShiire6_24percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KazeiShiire6_24percent() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShKamokuShukei.KazeiShiire6_24percentColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'KazeiShiire6_24percent' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiShiire6_24percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKazeiShiire7_8percent() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.KazeiShiire7_8percentColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiShiire7_8percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KazeiShiire7_8percent() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShKamokuShukei.KazeiShiire7_8percentColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'KazeiShiire7_8percent' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.KazeiShiire7_8percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NTokuteiKazeiShiireTotal() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiireTotalColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiireTotalColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property TokuteiKazeiShiireTotal() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiireTotalColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'TokuteiKazeiShiireTotal' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiireTotalColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NTokuteiKazeiShiire6_3percent() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiire6_3percentColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiire6_3percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property TokuteiKazeiShiire6_3percent() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiire6_3percentColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'TokuteiKazeiShiire6_3percent' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiire6_3percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NTokuteiKazeiShiire6_24percent() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiire6_24percentColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiire6_24percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property TokuteiKazeiShiire6_24percent() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiire6_24percentColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'TokuteiKazeiShiire6_24percent' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiire6_24percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NTokuteiKazeiShiire7_8percent() As Object
+            Get
+                Return Me(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiire7_8percentColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiire7_8percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property TokuteiKazeiShiire7_8percent() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiire7_8percentColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShKamokuShukei' にある列 'TokuteiKazeiShiire7_8percent' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiire7_8percentColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHyoKbnNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.HyoKbnColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHyoKbnNull()
+            Me(Me.tableC_ZaiShKamokuShukei.HyoKbnColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsGyoRenbanNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.GyoRenbanColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetGyoRenbanNull()
+            Me(Me.tableC_ZaiShKamokuShukei.GyoRenbanColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNameKakkoLNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.NameKakkoLColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNameKakkoLNull()
+            Me(Me.tableC_ZaiShKamokuShukei.NameKakkoLColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNameKakkoRNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.NameKakkoRColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNameKakkoRNull()
+            Me(Me.tableC_ZaiShKamokuShukei.NameKakkoRColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKasenKbnNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.KasenKbnColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKasenKbnNull()
+            Me(Me.tableC_ZaiShKamokuShukei.KasenKbnColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsAmikakeKbnNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.AmikakeKbnColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetAmikakeKbnNull()
+            Me(Me.tableC_ZaiShKamokuShukei.AmikakeKbnColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsYosoOutputKbnNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.YosoOutputKbnColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetYosoOutputKbnNull()
+            Me(Me.tableC_ZaiShKamokuShukei.YosoOutputKbnColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKamokuKbnNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.KamokuKbnColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKamokuKbnNull()
+            Me(Me.tableC_ZaiShKamokuShukei.KamokuKbnColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsGokeiKamokuKbnNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.GokeiKamokuKbnColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetGokeiKamokuKbnNull()
+            Me(Me.tableC_ZaiShKamokuShukei.GokeiKamokuKbnColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsUriageShiireKbnNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.UriageShiireKbnColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetUriageShiireKbnNull()
+            Me(Me.tableC_ZaiShKamokuShukei.UriageShiireKbnColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHyojiNameNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.HyojiNameColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHyojiNameNull()
+            Me(Me.tableC_ZaiShKamokuShukei.HyojiNameColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKamokuCodeNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.KamokuCodeColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKamokuCodeNull()
+            Me(Me.tableC_ZaiShKamokuShukei.KamokuCodeColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHojoCodeNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.HojoCodeColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHojoCodeNull()
+            Me(Me.tableC_ZaiShKamokuShukei.HojoCodeColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZogenGakuNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.ZogenGakuColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZogenGakuNull()
+            Me(Me.tableC_ZaiShKamokuShukei.ZogenGakuColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsFukazeiGakuNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.FukazeiGakuColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetFukazeiGakuNull()
+            Me(Me.tableC_ZaiShKamokuShukei.FukazeiGakuColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHikazeiGakuNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.HikazeiGakuColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHikazeiGakuNull()
+            Me(Me.tableC_ZaiShKamokuShukei.HikazeiGakuColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsYushutsuGakuNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.YushutsuGakuColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetYushutsuGakuNull()
+            Me(Me.tableC_ZaiShKamokuShukei.YushutsuGakuColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsTokuteiKazeiShiireNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiireColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetTokuteiKazeiShiireNull()
+            Me(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiireColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKazeiTorihikiTotalNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.KazeiTorihikiTotalColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKazeiTorihikiTotalNull()
+            Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihikiTotalColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKazeiTorihiki3percentNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki3percentColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKazeiTorihiki3percentNull()
+            Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki3percentColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKazeiTorihiki4percentNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki4percentColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKazeiTorihiki4percentNull()
+            Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki4percentColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKazeiTorihiki6_3percentNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki6_3percentColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKazeiTorihiki6_3percentNull()
+            Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki6_3percentColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKazeiTorihiki6_24percentNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki6_24percentColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKazeiTorihiki6_24percentNull()
+            Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki6_24percentColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKazeiTorihiki7_8percentNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki7_8percentColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKazeiTorihiki7_8percentNull()
+            Me(Me.tableC_ZaiShKamokuShukei.KazeiTorihiki7_8percentColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKazeiKamotsuTotalNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.KazeiKamotsuTotalColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKazeiKamotsuTotalNull()
+            Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsuTotalColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKazeiKamotsu3percentNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu3percentColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKazeiKamotsu3percentNull()
+            Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu3percentColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKazeiKamotsu4percentNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu4percentColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKazeiKamotsu4percentNull()
+            Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu4percentColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKazeiKamotsu6_3percentNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu6_3percentColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKazeiKamotsu6_3percentNull()
+            Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu6_3percentColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKazeiKamotsu6_24percentNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu6_24percentColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKazeiKamotsu6_24percentNull()
+            Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu6_24percentColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKazeiKamotsu7_8percentNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu7_8percentColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKazeiKamotsu7_8percentNull()
+            Me(Me.tableC_ZaiShKamokuShukei.KazeiKamotsu7_8percentColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKazeiShiireTotalNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.KazeiShiireTotalColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKazeiShiireTotalNull()
+            Me(Me.tableC_ZaiShKamokuShukei.KazeiShiireTotalColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKazeiShiire3percentNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.KazeiShiire3percentColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKazeiShiire3percentNull()
+            Me(Me.tableC_ZaiShKamokuShukei.KazeiShiire3percentColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKazeiShiire4percentNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.KazeiShiire4percentColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKazeiShiire4percentNull()
+            Me(Me.tableC_ZaiShKamokuShukei.KazeiShiire4percentColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKazeiShiire6_3percentNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.KazeiShiire6_3percentColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKazeiShiire6_3percentNull()
+            Me(Me.tableC_ZaiShKamokuShukei.KazeiShiire6_3percentColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKazeiShiire6_24percentNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.KazeiShiire6_24percentColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKazeiShiire6_24percentNull()
+            Me(Me.tableC_ZaiShKamokuShukei.KazeiShiire6_24percentColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKazeiShiire7_8percentNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.KazeiShiire7_8percentColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKazeiShiire7_8percentNull()
+            Me(Me.tableC_ZaiShKamokuShukei.KazeiShiire7_8percentColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsTokuteiKazeiShiireTotalNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiireTotalColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetTokuteiKazeiShiireTotalNull()
+            Me(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiireTotalColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsTokuteiKazeiShiire6_3percentNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiire6_3percentColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetTokuteiKazeiShiire6_3percentNull()
+            Me(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiire6_3percentColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsTokuteiKazeiShiire6_24percentNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiire6_24percentColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetTokuteiKazeiShiire6_24percentNull()
+            Me(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiire6_24percentColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsTokuteiKazeiShiire7_8percentNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiire7_8percentColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetTokuteiKazeiShiire7_8percentNull()
+            Me(Me.tableC_ZaiShKamokuShukei.TokuteiKazeiShiire7_8percentColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Class C_ZaiShKamokuShukeiRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As C_ZaiShKamokuShukeiRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New(ByVal row As C_ZaiShKamokuShukeiRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Row() As C_ZaiShKamokuShukeiRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+End Class

@@ -1,0 +1,4 @@
+Imports Jalnorex.Ixvorio.Framework.Library
+
+Partial Public Class CZaiShKamokuShukeiData
+End Class

@@ -1,0 +1,6 @@
+Partial Class CZaiShohizeiUchiwakeInfoData
+    Partial Class C_ZaiShohizeiUchiwakeInfoDataTable
+
+    End Class
+
+End Class

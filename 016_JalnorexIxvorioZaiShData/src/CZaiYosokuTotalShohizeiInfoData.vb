@@ -1,0 +1,2 @@
+Partial Class CZaiYosokuTotalShohizeiInfoData
+End Class

@@ -1,0 +1,497 @@
+Imports Jalnorex.Ixvorio.Framework.Data
+Imports Jalnorex.Ixvorio.Framework.Library
+Imports Jalnorex.Ixvorio.Framework.UI
+Imports Jalnorex.Ixvorio.Zai.Fw.Data
+Imports Jalnorex.Ixvorio.Zai.Kc.Data
+Imports Jalnorex.Ixvorio.Zai.Kc.UI.ServiceGateway
+Imports Jalnorex.Ixvorio.Zai.Fw.UI.ServiceGateway
+
+Partial Public Class frmZaiKcShiwakeErrorCheckShiji
+    Inherits Jalnorex.Ixvorio.Zai.Fw.UI.frmZaiFwFormBase
+
+#Region "定数"
+
+#End Region
+
+#Region "フィールド"
+
+
+#End Region
+
+
+    ''' <summary>
+    ''' 入力されたデータが適切かどうかの検証を行う
+    ''' </summary>
+    ''' <returns></returns>
+    ''' <remarks></remarks>
+    Private Function IsValidInputData() As Boolean
+
+        ' A return of True means a check failed and the user has already been told and sent to the
+        ' field. False means every check passed.
+        Try
+
+            '険視対象のコントロールに設定されていたエラーを解除します
+            Me.txtFromCheckKikanMonth.ClearError()
+
+            Me.txtFromCheckKikanDay.ClearError()
+
+            ''To
+            Me.txtToCheckKikanMonth.ClearError()
+
+            Me.txtToCheckKikanDay.ClearError()
+            '日付逆転チェックを行います。
+            If Me.CheckDate Then Return True
+
+            Dim logic As New ZaiFwTsukisuCalcLogicGW
+
+            '画面を開いた遷移元が仕訳エラーチェック(指示登録)の場合
+            If m_CheckShijiHolder Is Nothing Then
+
+                '開始日(月度)の仕分日付に設定されているかチェックをかけます。
+                If Me.optOutputKbn0.Checked Then
+                    If Not logic.HasShiwakeGappiInputCheck(Me.UserContext, 1, CInt(Me.txtFromCheckKikanMonth.Text), CInt(Me.txtFromCheckKikanDay.Text)) Then
+                        ' The message key selects the text, and the six empty strings fill its
+                        ' placeholders.
+                        UIUtil.ShowMessage(UserContext, ErrTsukiHanni, "", "", "", "", "", "")
+                        '開始日(月度)にフォーカスを当てます。
+                        Me.txtFromCheckKikanMonth.SetError()
+                        Me.txtFromCheckKikanMonth.Focus()
+                        Return True
+                    End If
+                    '終了日(月度)の仕分日付に設定されているかチェックをかけます。
+                    If Not logic.HasShiwakeGappiInputCheck(Me.UserContext, 1, CInt(Me.txtToCheckKikanMonth.Text), CInt(Me.txtToCheckKikanDay.Text)) Then
+                        UIUtil.ShowMessage(UserContext, ErrTsukiHanni, "", "", "", "", "", "")
+                        '終了日(月度)にフォーカスを当てます。
+                        Me.txtToCheckKikanMonth.SetError()
+                        Me.txtToCheckKikanMonth.Focus()
+                        Return True
+                    End If
+
+                    '委譲先(区分)を処理
+                    If Not Me.IsCheckInput Then
+                        ' The range is compared using the m_CheckFromDate and m_CheckToDate
+                        ' fields. An equal start and end date passes, and only an end date earlier
+                        ' than the start fails.
+                        If Not (m_CheckToDate >= m_CheckFromDate) Then
+                            UIUtil.ShowMessage(UserContext, ErrJiOver, "", "", "", "", "", "")
+                            '開始日(期間月)にフォーカスを当てます。
+                            Me.txtFromCheckKikanMonth.SetError()
+                            Me.txtFromCheckKikanDay.SetError()
+                            Me.txtToCheckKikanMonth.SetError()
+                            Me.txtToCheckKikanDay.SetError()
+                            ' On a reversed range all four fields are marked, and focus goes to
+                            ' the start month.
+                            Me.txtFromCheckKikanMonth.Focus()
+                            Return True
+                        End If
+                    Else
+                        Return True
+                    End If
+                End If
+
+                If Me.optOutputKbn1.Checked Then
+                    '開始日(期間月)の仕分日付に設定されているかチェックをかけます。
+                    If Not logic.HasShiwakeGappiInputCheck(Me.UserContext, 0, CInt(Me.txtFromCheckKikanMonth.Text), CInt(Me.txtFromCheckKikanDay.Text)) Then
+                        UIUtil.ShowMessage(UserContext, ErrTsukiHanni, "", "", "", "", "", "")
+                        '開始日(期間月)にフォーカスを当てます。
+                        Me.txtFromCheckKikanMonth.SetError()
+                        Me.txtFromCheckKikanMonth.Focus()
+                        Return True
+                    End If
+                    '終了日(期間月)の仕分日付に設定されているかチェックをかけます。
+                    If Not logic.HasShiwakeGappiInputCheck(Me.UserContext, 0, CInt(Me.txtToCheckKikanMonth.Text), CInt(Me.txtToCheckKikanDay.Text)) Then
+                        UIUtil.ShowMessage(UserContext, ErrTsukiHanni, "", "", "", "", "", "")
+                        '終了日(期間月)にフォーカスを当てます。
+                        Me.txtToCheckKikanMonth.SetError()
+                        Me.txtToCheckKikanMonth.Focus()
+                        Return True
+                    End If
+
+                    '委譲先(区分)を処理
+                    If Not Me.IsCheckInput Then
+                        If Not (m_CheckToDate >= m_CheckFromDate) Then
+                            UIUtil.ShowMessage(UserContext, ErrJiOver, "", "", "", "", "", "")
+                            '開始日(期間月)にフォーカスを当てます。
+                            Me.txtFromCheckKikanMonth.SetError()
+                            Me.txtFromCheckKikanDay.SetError()
+                            Me.txtToCheckKikanMonth.SetError()
+                            Me.txtToCheckKikanDay.SetError()
+                            Me.txtFromCheckKikanMonth.Focus()
+                            Return True
+                        End If
+                    Else
+                        Return True
+                    End If
+
+                End If
+
+                '画面を開いた遷移元が仕訳エラーチェック(実行)の場合
+            ElseIf m_CheckShijiHolder IsNot Nothing Then
+
+                '委譲先(区分)を処理
+                If Not Me.IsCheckInput Then
+                    ' In this branch the posting calendar checks are not made. The range is
+                    ' compared using the values from CheckFromNengappi and CheckToNengappi rather
+                    ' than the date fields.
+                    If Not (CheckToNengappi() >= CheckFromNengappi()) Then
+                        UIUtil.ShowMessage(UserContext, ErrJiOver, "", "", "", "", "", "")
+                        '開始日(期間月)にフォーカスを当てます。
+                        Me.txtFromCheckKikanMonth.SetError()
+                        Me.txtFromCheckKikanDay.SetError()
+                        Me.txtToCheckKikanMonth.SetError()
+                        Me.txtToCheckKikanDay.SetError()
+                        Me.txtFromCheckKikanMonth.Focus()
+                        Return True
+                    End If
+                Else
+                    Return True
+                End If
+
+            Else
+                Throw New Pap05ArgumentException("データホルダ取得時にエラーが発生しました。")
+            End If
+
+
+            Return False
+
+        Catch ex As Exception
+            UIUtil.ShowErrorMessage("出力月のエラーチェックでエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+        End Try
+    End Function
+
+
+    ''' <summary>
+    ''' 上段の行と入れ替え処理
+    ''' </summary>
+    ''' <remarks></remarks>
+    Private Sub ChangeUpData()
+        Try
+
+
+            Dim activePositionRow As Integer
+
+            Dim changeMasterText As String
+
+            Dim changeShiwakeHyojunText As String
+
+            Dim SheetRowCount As Integer
+
+            m_TableEvent = Nothing
+
+            ' The grid row of the active cell is the row being moved.
+            activePositionRow = Me.shtSearchPattern.ActivePosition.Row
+
+            changeMasterText = String.Empty
+            changeShiwakeHyojunText = String.Empty
+
+
+            '空行以外だった場合行の入替を行う
+            If activePositionRow <> 0 Then
+
+                '空行以外の場合
+                If Not Me.shtSearchPattern.Item(1, activePositionRow).Text.Equals(String.Empty) And Not Me.shtSearchPattern.Item(1, activePositionRow - 1).Text.Equals(String.Empty) Then
+
+                    '入れ替え元(マスター行)の内容を退避
+                    changeMasterText = Me.shtSearchPattern.Item(0, activePositionRow).Text
+
+                    '入れ替え元(マスター行)の内容を退避
+                    changeShiwakeHyojunText = Me.shtSearchPattern.Item(1, activePositionRow).Text
+                    '1行上のマスター行と入れかえ
+                    Me.shtSearchPattern.Item(0, activePositionRow).Text = Me.shtSearchPattern.Item(0, activePositionRow - 1).Text
+                    '1行上のマスター行と入れかえ
+                    Me.shtSearchPattern.Item(1, activePositionRow).Text = Me.shtSearchPattern.Item(1, activePositionRow - 1).Text
+
+                    '1行上の仕訳標準と入れ替え
+                    Me.shtSearchPattern.Item(0, activePositionRow - 1).Text = changeMasterText
+                    '1行上の仕訳標準と入れ替え
+                    Me.shtSearchPattern.Item(1, activePositionRow - 1).Text = changeShiwakeHyojunText
+
+                    '1行上と入れ替えたデータをテーブルに書き込む
+                    ChangeUpTradeData(activePositionRow)
+                    'アクティブセル
+                    Me.shtSearchPattern.ActivePosition = New GrapeCity.Win.ElTabelle.Position(Me.shtSearchPattern.ActivePosition.Column, activePositionRow - 1)
+
+                End If
+
+            End If
+
+            m_TableEvent = m_ZaiShiwakeErrCheckData.M_ZaiShiwakeErrCheck
+
+            ' Runs whether or not a swap took place, so the F10 state is refreshed after every
+            ' attempt.
+            SetF10Button()
+            Exit Sub
+
+        Catch ex As Exception
+            UIUtil.ShowErrorMessage("1行上段の行と入れ替え処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+        End Try
+    End Sub
+
+
+    ''' <summary>
+    ''' 下段の行とを入れ替え処理
+    ''' </summary>
+    ''' <remarks></remarks>
+    Private Sub ChangeDownData()
+        Try
+
+
+            Dim activePositionRow As Integer
+
+            Dim changeMasterText As String
+
+            Dim changeShiwakeHyojunText As String
+
+            Dim SheetRowCount As Integer
+
+            m_TableEvent = Nothing
+
+            activePositionRow = Me.shtSearchPattern.ActivePosition.Row
+
+            changeMasterText = String.Empty
+            changeShiwakeHyojunText = String.Empty
+
+            SheetRowCount = 0
+
+            '最大行数を取得
+            SheetRowCount = GetNumber()
+
+
+            '空行以外だった場合行の入替を行う
+            If activePositionRow + 1 < SheetRowCount Then
+
+                '空行以外の場合
+                If Not Me.shtSearchPattern.Item(1, activePositionRow).Text.Equals(String.Empty) And Not Me.shtSearchPattern.Item(1, activePositionRow + 1).Text.Equals(String.Empty) Then
+
+                    '入れ替え元(マスター行)の内容を退避
+                    changeMasterText = Me.shtSearchPattern.Item(0, activePositionRow).Text
+                    '入れ替え元(マスター行)の内容を退避
+                    changeShiwakeHyojunText = Me.shtSearchPattern.Item(1, activePositionRow).Text
+                    '1行下のマスター行と入れかえ
+                    Me.shtSearchPattern.Item(0, activePositionRow).Text = Me.shtSearchPattern.Item(0, activePositionRow + 1).Text
+                    '1行下のマスター行と入れかえ
+                    Me.shtSearchPattern.Item(1, activePositionRow).Text = Me.shtSearchPattern.Item(1, activePositionRow + 1).Text
+                    '1行下の仕訳標準と入れ替え
+                    Me.shtSearchPattern.Item(0, activePositionRow + 1).Text = changeMasterText
+                    '1行下の仕訳標準と入れ替え
+                    Me.shtSearchPattern.Item(1, activePositionRow + 1).Text = changeShiwakeHyojunText
+
+                    '1行下と入れ替えたデータをテーブルに書き込む
+                    ChangeDownTradeData(activePositionRow)
+                    'アクティブセル
+                    Me.shtSearchPattern.ActivePosition = New GrapeCity.Win.ElTabelle.Position(Me.shtSearchPattern.ActivePosition.Column, activePositionRow + 1)
+
+                End If
+
+            End If
+
+            m_TableEvent = m_ZaiShiwakeErrCheckData.M_ZaiShiwakeErrCheck
+
+            SetF10Button()
+            Exit Sub
+
+        Catch ex As Exception
+            UIUtil.ShowErrorMessage("1行下段の行と入れ替え処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 入力した行をキーにして上の行と入力内容を入れ替える
+    ''' </summary>
+    ''' <param name="activePositionRow">入力行</param>
+    ''' <remarks></remarks>
+    Private Sub ChangeUpTradeData(ByVal activePositionRow As Integer)
+
+        Try
+
+            Dim firstDr As ZaiShiwakeErrCheckData.M_ZaiShiwakeErrCheckRow
+            Dim secondeDr As ZaiShiwakeErrCheckData.M_ZaiShiwakeErrCheckRow
+
+            Dim firstRowIndex As Integer = 0
+            Dim secondRowIndex As Integer = 0
+
+            Dim uDr As ZaiShiwakeErrCheckData.M_ZaiShiwakeErrCheckRow
+
+            Dim firstSerialNumber As Integer = -1
+            Dim secondSerialNumber As Integer = -1
+
+
+            '入れ替え元の行を取得
+            firstRowIndex = SearchFromIndex(activePositionRow)
+            secondRowIndex = SearchToIndex(activePositionRow)
+
+            '入れ替え先の行を格納するためのデータロウを追加
+            firstDr = m_ZaiShiwakeErrCheckData.M_ZaiShiwakeErrCheck(firstRowIndex)
+            secondeDr = m_ZaiShiwakeErrCheckData.M_ZaiShiwakeErrCheck(secondRowIndex)
+
+            '入れ替え用のテーブル
+            uDr = m_ZaiShiwakeErrCheckData.M_ZaiShiwakeErrCheck.NewM_ZaiShiwakeErrCheckRow
+
+            uDr.JimushoID = secondeDr.JimushoID
+            uDr.NaibuID = secondeDr.NaibuID
+            uDr.SerialNumber = secondeDr.SerialNumber
+            uDr.JikkoKbn = secondeDr.JikkoKbn
+            uDr.SearchPatternName = secondeDr.SearchPatternName
+            uDr.KariKamokuNaibuIDFrom = secondeDr.KariKamokuNaibuIDFrom
+            uDr.KariHojoNaibuIDFrom = secondeDr.KariHojoNaibuIDFrom
+            uDr.KariKamokuNaibuIDTo = secondeDr.KariKamokuNaibuIDTo
+            uDr.KariHojoNaibuIDTo = secondeDr.KariHojoNaibuIDTo
+            uDr.KariRonriKbn = secondeDr.KariRonriKbn
+            uDr.KashiKamokuNaibuIDFrom = secondeDr.KashiKamokuNaibuIDFrom
+            uDr.KashiHojoNaibuIDFrom = secondeDr.KashiHojoNaibuIDFrom
+            uDr.KashiKamokuNaibuIDTo = secondeDr.KashiKamokuNaibuIDTo
+            uDr.KashiHojoNaibuIDTo = secondeDr.KashiHojoNaibuIDTo
+            uDr.KessanShiwakeKbn = secondeDr.KessanShiwakeKbn
+            uDr.DenpyoNumberFrom = secondeDr.DenpyoNumberFrom
+            uDr.DenpyoNumberTo = secondeDr.DenpyoNumberTo
+            uDr.NKingakuFrom = secondeDr.NKingakuFrom
+            uDr.NKingakuTo = secondeDr.NKingakuTo
+            uDr.Tekiyo1 = secondeDr.Tekiyo1
+            uDr.Tekiyo2 = secondeDr.Tekiyo2
+            uDr.Tekiyo3 = secondeDr.Tekiyo3
+            uDr.TekiyoRonriKbn = secondeDr.TekiyoRonriKbn
+            uDr.BumonKariKashiKbn = secondeDr.BumonKariKashiKbn
+            uDr.BumonNaibuIDFrom = secondeDr.BumonNaibuIDFrom
+            uDr.BumonNaibuIDTo = secondeDr.BumonNaibuIDTo
+            uDr.InputKariKashiKbn = secondeDr.InputKariKashiKbn
+            uDr.InputMatchKbn = secondeDr.InputMatchKbn
+            uDr.NInputKbn = secondeDr.NInputKbn
+            uDr.ZeiritsuKariKashiKbn = secondeDr.ZeiritsuKariKashiKbn
+            uDr.ZeiritsuMatchKbn = secondeDr.ZeiritsuMatchKbn
+            uDr.ZeiritsuKbn = secondeDr.ZeiritsuKbn
+            uDr.KazeiKariKashiKbn = secondeDr.KazeiKariKashiKbn
+            uDr.KazeiMatchKbn = secondeDr.KazeiMatchKbn
+            uDr.KazeiKbnFrom = secondeDr.KazeiKbnFrom
+            uDr.KazeiKbnTo = secondeDr.KazeiKbnTo
+            uDr.SeikyuKariKashiKbn = secondeDr.SeikyuKariKashiKbn
+            uDr.SeikyuMatchKbn = secondeDr.SeikyuMatchKbn
+            uDr.NSeikyuKbn = secondeDr.NSeikyuKbn
+            uDr.ZeikomiSanmanKbn = secondeDr.ZeikomiSanmanKbn
+            uDr.KakuninMarkNaibuID = secondeDr.KakuninMarkNaibuID
+            uDr.NFusenColorKbn = secondeDr.NFusenColorKbn
+            uDr.FusenText = secondeDr.FusenText
+            uDr.NaibuTorihikiKbn = secondeDr.NaibuTorihikiKbn
+            uDr.DeleteKbn = secondeDr.DeleteKbn
+            uDr.SortNumber = secondeDr.SortNumber
+
+            firstSerialNumber = firstDr.SerialNumber
+            secondSerialNumber = secondeDr.SerialNumber
+
+            ' JimushoID and NaibuID move with the content, so the identifiers travel with the
+            ' pattern.
+            secondeDr.JimushoID = firstDr.JimushoID
+            secondeDr.NaibuID = firstDr.NaibuID
+
+            ' Debug.WriteLine runs only in builds where DEBUG is defined.
+            Debug.WriteLine("シリアルナンバー入れ替え前[firstSerialNumber:" + firstSerialNumber.ToString + "][secondSerialNumber:" + secondSerialNumber.ToString + "] ")
+
+            secondeDr.SerialNumber = -1
+
+            secondeDr.JikkoKbn = firstDr.JikkoKbn
+            secondeDr.SearchPatternName = firstDr.SearchPatternName
+            secondeDr.KariKamokuNaibuIDFrom = firstDr.KariKamokuNaibuIDFrom
+            secondeDr.KariHojoNaibuIDFrom = firstDr.KariHojoNaibuIDFrom
+            secondeDr.KariKamokuNaibuIDTo = firstDr.KariKamokuNaibuIDTo
+            secondeDr.KariHojoNaibuIDTo = firstDr.KariHojoNaibuIDTo
+            secondeDr.KariRonriKbn = firstDr.KariRonriKbn
+            secondeDr.KashiKamokuNaibuIDFrom = firstDr.KashiKamokuNaibuIDFrom
+            secondeDr.KashiHojoNaibuIDFrom = firstDr.KashiHojoNaibuIDFrom
+            secondeDr.KashiKamokuNaibuIDTo = firstDr.KashiKamokuNaibuIDTo
+            secondeDr.KashiHojoNaibuIDTo = firstDr.KashiHojoNaibuIDTo
+            secondeDr.KessanShiwakeKbn = firstDr.KessanShiwakeKbn
+            secondeDr.DenpyoNumberFrom = firstDr.DenpyoNumberFrom
+            secondeDr.DenpyoNumberTo = firstDr.DenpyoNumberTo
+            secondeDr.NKingakuFrom = firstDr.NKingakuFrom
+            secondeDr.NKingakuTo = firstDr.NKingakuTo
+            secondeDr.Tekiyo1 = firstDr.Tekiyo1
+            secondeDr.Tekiyo2 = firstDr.Tekiyo2
+            secondeDr.Tekiyo3 = firstDr.Tekiyo3
+            secondeDr.TekiyoRonriKbn = firstDr.TekiyoRonriKbn
+            secondeDr.BumonKariKashiKbn = firstDr.BumonKariKashiKbn
+            secondeDr.BumonNaibuIDFrom = firstDr.BumonNaibuIDFrom
+            secondeDr.BumonNaibuIDTo = firstDr.BumonNaibuIDTo
+            secondeDr.InputKariKashiKbn = firstDr.InputKariKashiKbn
+            secondeDr.InputMatchKbn = firstDr.InputMatchKbn
+            secondeDr.NInputKbn = firstDr.NInputKbn
+            secondeDr.ZeiritsuKariKashiKbn = firstDr.ZeiritsuKariKashiKbn
+            secondeDr.ZeiritsuMatchKbn = firstDr.ZeiritsuMatchKbn
+            secondeDr.ZeiritsuKbn = firstDr.ZeiritsuKbn
+            secondeDr.KazeiKariKashiKbn = firstDr.KazeiKariKashiKbn
+            secondeDr.KazeiMatchKbn = firstDr.KazeiMatchKbn
+            secondeDr.KazeiKbnFrom = firstDr.KazeiKbnFrom
+            secondeDr.KazeiKbnTo = firstDr.KazeiKbnTo
+            secondeDr.SeikyuKariKashiKbn = firstDr.SeikyuKariKashiKbn
+            secondeDr.SeikyuMatchKbn = firstDr.SeikyuMatchKbn
+            secondeDr.NSeikyuKbn = firstDr.NSeikyuKbn
+            secondeDr.ZeikomiSanmanKbn = firstDr.ZeikomiSanmanKbn
+            secondeDr.KakuninMarkNaibuID = firstDr.KakuninMarkNaibuID
+            secondeDr.NFusenColorKbn = firstDr.NFusenColorKbn
+            secondeDr.FusenText = firstDr.FusenText
+            secondeDr.NaibuTorihikiKbn = firstDr.NaibuTorihikiKbn
+            secondeDr.DeleteKbn = firstDr.DeleteKbn
+            ' SortNumber is swapped along with the content, so the stored sort order follows the
+            ' moved pattern.
+            secondeDr.SortNumber = firstDr.SortNumber
+
+            firstDr.JimushoID = uDr.JimushoID
+            firstDr.NaibuID = uDr.NaibuID
+            ' This assigns the first row's own saved serial number, so the first row keeps its
+            ' serial number while every other column takes the second row's values.
+            firstDr.SerialNumber = firstSerialNumber
+            firstDr.JikkoKbn = uDr.JikkoKbn
+            firstDr.SearchPatternName = uDr.SearchPatternName
+            firstDr.KariKamokuNaibuIDFrom = uDr.KariKamokuNaibuIDFrom
+            firstDr.KariHojoNaibuIDFrom = uDr.KariHojoNaibuIDFrom
+            firstDr.KariKamokuNaibuIDTo = uDr.KariKamokuNaibuIDTo
+            firstDr.KariHojoNaibuIDTo = uDr.KariHojoNaibuIDTo
+            firstDr.KariRonriKbn = uDr.KariRonriKbn
+            firstDr.KashiKamokuNaibuIDFrom = uDr.KashiKamokuNaibuIDFrom
+            firstDr.KashiHojoNaibuIDFrom = uDr.KashiHojoNaibuIDFrom
+            firstDr.KashiKamokuNaibuIDTo = uDr.KashiKamokuNaibuIDTo
+            firstDr.KashiHojoNaibuIDTo = uDr.KashiHojoNaibuIDTo
+            firstDr.KessanShiwakeKbn = uDr.KessanShiwakeKbn
+            firstDr.DenpyoNumberFrom = uDr.DenpyoNumberFrom
+            firstDr.DenpyoNumberTo = uDr.DenpyoNumberTo
+            firstDr.NKingakuFrom = uDr.NKingakuFrom
+            firstDr.NKingakuTo = uDr.NKingakuTo
+            firstDr.Tekiyo1 = uDr.Tekiyo1
+            firstDr.Tekiyo2 = uDr.Tekiyo2
+            firstDr.Tekiyo3 = uDr.Tekiyo3
+            firstDr.TekiyoRonriKbn = uDr.TekiyoRonriKbn
+            firstDr.BumonKariKashiKbn = uDr.BumonKariKashiKbn
+            firstDr.BumonNaibuIDFrom = uDr.BumonNaibuIDFrom
+            firstDr.BumonNaibuIDTo = uDr.BumonNaibuIDTo
+            firstDr.InputKariKashiKbn = uDr.InputKariKashiKbn
+            firstDr.InputMatchKbn = uDr.InputMatchKbn
+            firstDr.NInputKbn = uDr.NInputKbn
+            firstDr.ZeiritsuKariKashiKbn = uDr.ZeiritsuKariKashiKbn
+            firstDr.ZeiritsuMatchKbn = uDr.ZeiritsuMatchKbn
+            firstDr.ZeiritsuKbn = uDr.ZeiritsuKbn
+            firstDr.KazeiKariKashiKbn = uDr.KazeiKariKashiKbn
+            firstDr.KazeiMatchKbn = uDr.KazeiMatchKbn
+            firstDr.KazeiKbnFrom = uDr.KazeiKbnFrom
+            firstDr.KazeiKbnTo = uDr.KazeiKbnTo
+            firstDr.SeikyuKariKashiKbn = uDr.SeikyuKariKashiKbn
+            firstDr.SeikyuMatchKbn = uDr.SeikyuMatchKbn
+            firstDr.NSeikyuKbn = uDr.NSeikyuKbn
+            firstDr.ZeikomiSanmanKbn = uDr.ZeikomiSanmanKbn
+            firstDr.KakuninMarkNaibuID = uDr.KakuninMarkNaibuID
+            firstDr.NFusenColorKbn = uDr.NFusenColorKbn
+            firstDr.FusenText = uDr.FusenText
+            firstDr.NaibuTorihikiKbn = uDr.NaibuTorihikiKbn
+            firstDr.DeleteKbn = uDr.DeleteKbn
+            firstDr.SortNumber = uDr.SortNumber
+
+            secondeDr.SerialNumber = secondSerialNumber
+
+            Debug.WriteLine("シリアルナンバー入れ替え後[firstDr.SerialNumber:" + firstDr.SerialNumber.ToString + "][secondeDr.SerialNumber:" + secondeDr.SerialNumber.ToString + "] ")
+            Exit Sub
+
+        Catch ex As Exception
+            UIUtil.ShowErrorMessage("自分の位置と上隣のデータを入れ替える処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+        End Try
+
+    End Sub
+
+
+End Class

@@ -1,0 +1,3107 @@
+Option Strict Off
+Option Explicit On
+
+Imports Jalnorex.Ixvorio.Framework.Library
+
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("CZaiNenkanShukeiHeaderData"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
+Partial Public Class CZaiNenkanShukeiHeaderData
+    Inherits Global.System.Data.DataSet
+
+    Public Const TypeDataSetId As String = "CZaiNenkanShukeiHeaderData"
+    Private tableC_ZaiNenkanShukeiHeader As C_ZaiNenkanShukeiHeaderDataTable
+
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Public Sub New()
+        MyBase.New()
+        Me.BeginInit()
+        Me.InitClass()
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit()
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+        MyBase.New(info, context, False)
+        If (Me.IsBinarySerialized(info, context) = True) Then
+            Me.InitVars(False)
+            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
+            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
+            Return
+        End If
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)), String)
+        If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+            If (Not (ds.Tables("C_ZaiNenkanShukeiHeader")) Is Nothing) Then
+                MyBase.Tables.Add(New C_ZaiNenkanShukeiHeaderDataTable(ds.Tables("C_ZaiNenkanShukeiHeader")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, False, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars()
+        Else
+            Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+        End If
+        Me.GetSerializationData(info, context)
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"), _
+     Global.System.ComponentModel.Browsable(False), _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    Public ReadOnly Property C_ZaiNenkanShukeiHeader() As C_ZaiNenkanShukeiHeaderDataTable
+        Get
+            Return Me.tableC_ZaiNenkanShukeiHeader
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"), _
+     Global.System.ComponentModel.BrowsableAttribute(True), _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)> _
+    Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+        Get
+            Return Me._schemaSerializationMode
+        End Get
+        Set(ByVal value As Global.System.Data.SchemaSerializationMode)
+            Me._schemaSerializationMode = value
+        End Set
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"), _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)> _
+    Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+        Get
+            Return MyBase.Tables
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"), _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)> _
+    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+        Get
+            Return MyBase.Relations
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Protected Overrides Sub InitializeDerivedDataSet()
+        Me.BeginInit()
+        Me.InitClass()
+        Me.EndInit()
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As CZaiNenkanShukeiHeaderData = CType(MyBase.Clone, CZaiNenkanShukeiHeaderData)
+        cln.InitVars()
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Protected Overrides Function ShouldSerializeTables() As Boolean
+        Return False
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Protected Overrides Function ShouldSerializeRelations() As Boolean
+        Return False
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
+        If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Me.Reset()
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXml(reader)
+            If (Not (ds.Tables("C_ZaiNenkanShukeiHeader")) Is Nothing) Then
+                MyBase.Tables.Add(New C_ZaiNenkanShukeiHeaderDataTable(ds.Tables("C_ZaiNenkanShukeiHeader")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, False, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars()
+        Else
+            Me.ReadXml(reader)
+            Me.InitVars()
+        End If
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Friend Overloads Sub InitVars()
+        Me.InitVars(True)
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableC_ZaiNenkanShukeiHeader = CType(MyBase.Tables("C_ZaiNenkanShukeiHeader"), C_ZaiNenkanShukeiHeaderDataTable)
+        If (initTable = True) Then
+            If (Not (Me.tableC_ZaiNenkanShukeiHeader) Is Nothing) Then
+                Me.tableC_ZaiNenkanShukeiHeader.InitVars()
+            End If
+        End If
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Private Sub InitClass()
+        Me.DataSetName = TypeDataSetId
+        Me.Prefix = ""
+        Me.EnforceConstraints = True
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableC_ZaiNenkanShukeiHeader = New C_ZaiNenkanShukeiHeaderDataTable()
+        MyBase.Tables.Add(Me.tableC_ZaiNenkanShukeiHeader)
+        Me.CaseSensitive = True
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Private Function ShouldSerializeC_ZaiNenkanShukeiHeader() As Boolean
+        Return False
+    End Function
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars()
+        End If
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim ds As CZaiNenkanShukeiHeaderData = New CZaiNenkanShukeiHeaderData()
+        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+        Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+        any.Namespace = ds.Namespace
+        sequence.Items.Add(any)
+        type.Particle = sequence
+        Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+        If xs.Contains(dsSchema.TargetNamespace) Then
+            Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Try
+                Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                dsSchema.Write(s1)
+                Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                Do While schemas.MoveNext
+                    schema = CType(schemas.Current, Global.System.Xml.Schema.XmlSchema)
+                    s2.SetLength(0)
+                    schema.Write(s2)
+                    If (s1.Length = s2.Length) Then
+                        s1.Position = 0
+                        s2.Position = 0
+
+                        Do While ((s1.Position <> s1.Length) _
+                                    AndAlso (s1.ReadByte = s2.ReadByte))
+
+
+                        Loop
+                        If (s1.Position = s1.Length) Then
+                            Return type
+                        End If
+                    End If
+
+                Loop
+            Finally
+                If (Not (s1) Is Nothing) Then
+                    s1.Close()
+                End If
+                If (Not (s2) Is Nothing) Then
+                    s2.Close()
+                End If
+            End Try
+        End If
+        xs.Add(dsSchema)
+        Return type
+    End Function
+
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Public Delegate Sub C_ZaiNenkanShukeiHeaderRowChangeEventHandler(ByVal sender As Object, ByVal e As C_ZaiNenkanShukeiHeaderRowChangeEvent)
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(), _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")> _
+    Partial Public Class C_ZaiNenkanShukeiHeaderDataTable
+        Inherits Global.System.Data.TypedTableBase(Of C_ZaiNenkanShukeiHeaderRow)
+
+        Private columnKomonsakiID As Global.System.Data.DataColumn
+
+        Private columnKomonsakiName As Global.System.Data.DataColumn
+
+        Private columnTitle As Global.System.Data.DataColumn
+
+        Private columnFromJigyoNendoGengo As Global.System.Data.DataColumn
+
+        Private columnFromJigyoNendoYear As Global.System.Data.DataColumn
+
+        Private columnFromJigyoNendoMonth As Global.System.Data.DataColumn
+
+        Private columnFromJigyoNendoDay As Global.System.Data.DataColumn
+
+        Private columnToJigyoNendoGengo As Global.System.Data.DataColumn
+
+        Private columnToJigyoNendoYear As Global.System.Data.DataColumn
+
+        Private columnToJigyoNendoMonth As Global.System.Data.DataColumn
+
+        Private columnToJigyoNendoDay As Global.System.Data.DataColumn
+
+        Private columnOutputGengo As Global.System.Data.DataColumn
+
+        Private columnOutputNen As Global.System.Data.DataColumn
+
+        Private columnOutputTsuki As Global.System.Data.DataColumn
+
+        Private columnOutputTsukisu As Global.System.Data.DataColumn
+
+        Private columnTanni As Global.System.Data.DataColumn
+
+        Private columnEra1 As Global.System.Data.DataColumn
+
+        Private columnNen1 As Global.System.Data.DataColumn
+
+        Private columnTsuki1 As Global.System.Data.DataColumn
+
+        Private columnEra2 As Global.System.Data.DataColumn
+
+        Private columnNen2 As Global.System.Data.DataColumn
+
+        Private columnTsuki2 As Global.System.Data.DataColumn
+
+        Private columnEra3 As Global.System.Data.DataColumn
+
+        Private columnNen3 As Global.System.Data.DataColumn
+
+        Private columnTsuki3 As Global.System.Data.DataColumn
+
+        Private columnEra4 As Global.System.Data.DataColumn
+
+        Private columnNen4 As Global.System.Data.DataColumn
+
+        Private columnTsuki4 As Global.System.Data.DataColumn
+
+        Private columnEra5 As Global.System.Data.DataColumn
+
+        Private columnNen5 As Global.System.Data.DataColumn
+
+        Private columnTsuki5 As Global.System.Data.DataColumn
+
+        Private columnEra6 As Global.System.Data.DataColumn
+
+        Private columnNen6 As Global.System.Data.DataColumn
+
+        Private columnTsuki6 As Global.System.Data.DataColumn
+
+        Private columnEra7 As Global.System.Data.DataColumn
+
+        Private columnNen7 As Global.System.Data.DataColumn
+
+        Private columnTsuki7 As Global.System.Data.DataColumn
+
+        Private columnEra8 As Global.System.Data.DataColumn
+
+        Private columnNen8 As Global.System.Data.DataColumn
+
+        Private columnTsuki8 As Global.System.Data.DataColumn
+
+        Private columnEra9 As Global.System.Data.DataColumn
+
+        Private columnNen9 As Global.System.Data.DataColumn
+
+        Private columnTsuki9 As Global.System.Data.DataColumn
+
+        Private columnEra10 As Global.System.Data.DataColumn
+
+        Private columnNen10 As Global.System.Data.DataColumn
+
+        Private columnTsuki10 As Global.System.Data.DataColumn
+
+        Private columnEra11 As Global.System.Data.DataColumn
+
+        Private columnNen11 As Global.System.Data.DataColumn
+
+        Private columnTsuki11 As Global.System.Data.DataColumn
+
+        Private columnEra12 As Global.System.Data.DataColumn
+
+        Private columnNen12 As Global.System.Data.DataColumn
+
+        Private columnTsuki12 As Global.System.Data.DataColumn
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub New()
+            MyBase.New()
+            Me.TableName = "C_ZaiNenkanShukeiHeader"
+            Me.BeginInit()
+            Me.InitClass()
+            Me.EndInit()
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New()
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars()
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property KomonsakiIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKomonsakiID
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property KomonsakiNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKomonsakiName
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property TitleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTitle
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property FromJigyoNendoGengoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFromJigyoNendoGengo
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property FromJigyoNendoYearColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFromJigyoNendoYear
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property FromJigyoNendoMonthColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFromJigyoNendoMonth
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property FromJigyoNendoDayColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFromJigyoNendoDay
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property ToJigyoNendoGengoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnToJigyoNendoGengo
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property ToJigyoNendoYearColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnToJigyoNendoYear
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property ToJigyoNendoMonthColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnToJigyoNendoMonth
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property ToJigyoNendoDayColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnToJigyoNendoDay
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property OutputGengoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOutputGengo
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property OutputNenColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOutputNen
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property OutputTsukiColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOutputTsuki
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property OutputTsukisuColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOutputTsukisu
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property TanniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTanni
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Era1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEra1
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Nen1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNen1
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Tsuki1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTsuki1
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Era2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEra2
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Nen2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNen2
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Tsuki2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTsuki2
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Era3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEra3
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Nen3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNen3
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Tsuki3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTsuki3
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Era4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEra4
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Nen4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNen4
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Tsuki4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTsuki4
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Era5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEra5
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Nen5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNen5
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Tsuki5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTsuki5
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Era6Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEra6
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Nen6Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNen6
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Tsuki6Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTsuki6
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Era7Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEra7
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Nen7Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNen7
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Tsuki7Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTsuki7
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Era8Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEra8
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Nen8Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNen8
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Tsuki8Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTsuki8
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Era9Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEra9
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Nen9Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNen9
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Tsuki9Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTsuki9
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Era10Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEra10
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Nen10Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNen10
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Tsuki10Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTsuki10
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Era11Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEra11
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Nen11Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNen11
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Tsuki11Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTsuki11
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Era12Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEra12
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Nen12Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNen12
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Tsuki12Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTsuki12
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"), _
+         Global.System.ComponentModel.Browsable(False)> _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As C_ZaiNenkanShukeiHeaderRow
+            Get
+                Return CType(Me.Rows(index), C_ZaiNenkanShukeiHeaderRow)
+            End Get
+        End Property
+
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Event C_ZaiNenkanShukeiHeaderRowChanging As C_ZaiNenkanShukeiHeaderRowChangeEventHandler
+
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Event C_ZaiNenkanShukeiHeaderRowChanged As C_ZaiNenkanShukeiHeaderRowChangeEventHandler
+
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Event C_ZaiNenkanShukeiHeaderRowDeleting As C_ZaiNenkanShukeiHeaderRowChangeEventHandler
+
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Event C_ZaiNenkanShukeiHeaderRowDeleted As C_ZaiNenkanShukeiHeaderRowChangeEventHandler
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Overloads Sub AddC_ZaiNenkanShukeiHeaderRow(ByVal row As C_ZaiNenkanShukeiHeaderRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Overloads Function AddC_ZaiNenkanShukeiHeaderRow(ByVal KomonsakiID As String, ByVal KomonsakiName As String, ByVal Title As String, ByVal FromJigyoNendoGengo As String, ByVal FromJigyoNendoYear As Integer, ByVal FromJigyoNendoMonth As Integer, ByVal FromJigyoNendoDay As Integer, ByVal ToJigyoNendoGengo As String, ByVal ToJigyoNendoYear As Integer, ByVal ToJigyoNendoMonth As Integer, ByVal ToJigyoNendoDay As Integer, ByVal OutputGengo As String, ByVal OutputNen As Integer, ByVal OutputTsuki As Integer, ByVal OutputTsukisu As Integer, ByVal Tanni As String, ByVal Era1 As String, ByVal Nen1 As Integer, ByVal Tsuki1 As Integer, ByVal Era2 As String, ByVal Nen2 As Integer, ByVal Tsuki2 As Integer, ByVal Era3 As String, ByVal Nen3 As Integer, ByVal Tsuki3 As Integer, ByVal Era4 As String, ByVal Nen4 As Integer, ByVal Tsuki4 As Integer, ByVal Era5 As String, ByVal Nen5 As Integer, ByVal Tsuki5 As Integer, ByVal Era6 As String, ByVal Nen6 As Integer, ByVal Tsuki6 As Integer, ByVal Era7 As String, ByVal Nen7 As Integer, ByVal Tsuki7 As Integer, ByVal Era8 As String, ByVal Nen8 As Integer, ByVal Tsuki8 As Integer, ByVal Era9 As String, ByVal Nen9 As Integer, ByVal Tsuki9 As Integer, ByVal Era10 As String, ByVal Nen10 As Integer, ByVal Tsuki10 As Integer, ByVal Era11 As String, ByVal Nen11 As Integer, ByVal Tsuki11 As Integer, ByVal Era12 As String, ByVal Nen12 As Integer, ByVal Tsuki12 As Integer) As C_ZaiNenkanShukeiHeaderRow
+            Dim rowC_ZaiNenkanShukeiHeaderRow As C_ZaiNenkanShukeiHeaderRow = CType(Me.NewRow, C_ZaiNenkanShukeiHeaderRow)
+            Dim columnValuesArray() As Object = New Object() {KomonsakiID, KomonsakiName, Title, FromJigyoNendoGengo, FromJigyoNendoYear, FromJigyoNendoMonth, FromJigyoNendoDay, ToJigyoNendoGengo, ToJigyoNendoYear, ToJigyoNendoMonth, ToJigyoNendoDay, OutputGengo, OutputNen, OutputTsuki, OutputTsukisu, Tanni, Era1, Nen1, Tsuki1, Era2, Nen2, Tsuki2, Era3, Nen3, Tsuki3, Era4, Nen4, Tsuki4, Era5, Nen5, Tsuki5, Era6, Nen6, Tsuki6, Era7, Nen7, Tsuki7, Era8, Nen8, Tsuki8, Era9, Nen9, Tsuki9, Era10, Nen10, Tsuki10, Era11, Nen11, Tsuki11, Era12, Nen12, Tsuki12}
+            rowC_ZaiNenkanShukeiHeaderRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowC_ZaiNenkanShukeiHeaderRow)
+            Return rowC_ZaiNenkanShukeiHeaderRow
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As C_ZaiNenkanShukeiHeaderDataTable = CType(MyBase.Clone, C_ZaiNenkanShukeiHeaderDataTable)
+            cln.InitVars()
+            Return cln
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New C_ZaiNenkanShukeiHeaderDataTable()
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Friend Sub InitVars()
+            Me.columnKomonsakiID = MyBase.Columns("KomonsakiID")
+            Me.columnKomonsakiName = MyBase.Columns("KomonsakiName")
+            Me.columnTitle = MyBase.Columns("Title")
+            Me.columnFromJigyoNendoGengo = MyBase.Columns("FromJigyoNendoGengo")
+            Me.columnFromJigyoNendoYear = MyBase.Columns("FromJigyoNendoYear")
+            Me.columnFromJigyoNendoMonth = MyBase.Columns("FromJigyoNendoMonth")
+            Me.columnFromJigyoNendoDay = MyBase.Columns("FromJigyoNendoDay")
+            Me.columnToJigyoNendoGengo = MyBase.Columns("ToJigyoNendoGengo")
+            Me.columnToJigyoNendoYear = MyBase.Columns("ToJigyoNendoYear")
+            Me.columnToJigyoNendoMonth = MyBase.Columns("ToJigyoNendoMonth")
+            Me.columnToJigyoNendoDay = MyBase.Columns("ToJigyoNendoDay")
+            Me.columnOutputGengo = MyBase.Columns("OutputGengo")
+            Me.columnOutputNen = MyBase.Columns("OutputNen")
+            Me.columnOutputTsuki = MyBase.Columns("OutputTsuki")
+            Me.columnOutputTsukisu = MyBase.Columns("OutputTsukisu")
+            Me.columnTanni = MyBase.Columns("Tanni")
+            Me.columnEra1 = MyBase.Columns("Era1")
+            Me.columnNen1 = MyBase.Columns("Nen1")
+            Me.columnTsuki1 = MyBase.Columns("Tsuki1")
+            Me.columnEra2 = MyBase.Columns("Era2")
+            Me.columnNen2 = MyBase.Columns("Nen2")
+            Me.columnTsuki2 = MyBase.Columns("Tsuki2")
+            Me.columnEra3 = MyBase.Columns("Era3")
+            Me.columnNen3 = MyBase.Columns("Nen3")
+            Me.columnTsuki3 = MyBase.Columns("Tsuki3")
+            Me.columnEra4 = MyBase.Columns("Era4")
+            Me.columnNen4 = MyBase.Columns("Nen4")
+            Me.columnTsuki4 = MyBase.Columns("Tsuki4")
+            Me.columnEra5 = MyBase.Columns("Era5")
+            Me.columnNen5 = MyBase.Columns("Nen5")
+            Me.columnTsuki5 = MyBase.Columns("Tsuki5")
+            Me.columnEra6 = MyBase.Columns("Era6")
+            Me.columnNen6 = MyBase.Columns("Nen6")
+            Me.columnTsuki6 = MyBase.Columns("Tsuki6")
+            Me.columnEra7 = MyBase.Columns("Era7")
+            Me.columnNen7 = MyBase.Columns("Nen7")
+            Me.columnTsuki7 = MyBase.Columns("Tsuki7")
+            Me.columnEra8 = MyBase.Columns("Era8")
+            Me.columnNen8 = MyBase.Columns("Nen8")
+            Me.columnTsuki8 = MyBase.Columns("Tsuki8")
+            Me.columnEra9 = MyBase.Columns("Era9")
+            Me.columnNen9 = MyBase.Columns("Nen9")
+            Me.columnTsuki9 = MyBase.Columns("Tsuki9")
+            Me.columnEra10 = MyBase.Columns("Era10")
+            Me.columnNen10 = MyBase.Columns("Nen10")
+            Me.columnTsuki10 = MyBase.Columns("Tsuki10")
+            Me.columnEra11 = MyBase.Columns("Era11")
+            Me.columnNen11 = MyBase.Columns("Nen11")
+            Me.columnTsuki11 = MyBase.Columns("Tsuki11")
+            Me.columnEra12 = MyBase.Columns("Era12")
+            Me.columnNen12 = MyBase.Columns("Nen12")
+            Me.columnTsuki12 = MyBase.Columns("Tsuki12")
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Private Sub InitClass()
+            Me.columnKomonsakiID = New Global.System.Data.DataColumn("KomonsakiID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKomonsakiID)
+            Me.columnKomonsakiName = New Global.System.Data.DataColumn("KomonsakiName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKomonsakiName)
+            Me.columnTitle = New Global.System.Data.DataColumn("Title", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTitle)
+            Me.columnFromJigyoNendoGengo = New Global.System.Data.DataColumn("FromJigyoNendoGengo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFromJigyoNendoGengo)
+            Me.columnFromJigyoNendoYear = New Global.System.Data.DataColumn("FromJigyoNendoYear", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFromJigyoNendoYear)
+            Me.columnFromJigyoNendoMonth = New Global.System.Data.DataColumn("FromJigyoNendoMonth", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFromJigyoNendoMonth)
+            Me.columnFromJigyoNendoDay = New Global.System.Data.DataColumn("FromJigyoNendoDay", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFromJigyoNendoDay)
+            Me.columnToJigyoNendoGengo = New Global.System.Data.DataColumn("ToJigyoNendoGengo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnToJigyoNendoGengo)
+            Me.columnToJigyoNendoYear = New Global.System.Data.DataColumn("ToJigyoNendoYear", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnToJigyoNendoYear)
+            Me.columnToJigyoNendoMonth = New Global.System.Data.DataColumn("ToJigyoNendoMonth", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnToJigyoNendoMonth)
+            Me.columnToJigyoNendoDay = New Global.System.Data.DataColumn("ToJigyoNendoDay", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnToJigyoNendoDay)
+            Me.columnOutputGengo = New Global.System.Data.DataColumn("OutputGengo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOutputGengo)
+            Me.columnOutputNen = New Global.System.Data.DataColumn("OutputNen", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOutputNen)
+            Me.columnOutputTsuki = New Global.System.Data.DataColumn("OutputTsuki", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOutputTsuki)
+            Me.columnOutputTsukisu = New Global.System.Data.DataColumn("OutputTsukisu", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOutputTsukisu)
+            Me.columnTanni = New Global.System.Data.DataColumn("Tanni", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTanni)
+            Me.columnEra1 = New Global.System.Data.DataColumn("Era1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEra1)
+            Me.columnNen1 = New Global.System.Data.DataColumn("Nen1", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNen1)
+            Me.columnTsuki1 = New Global.System.Data.DataColumn("Tsuki1", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTsuki1)
+            Me.columnEra2 = New Global.System.Data.DataColumn("Era2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEra2)
+            Me.columnNen2 = New Global.System.Data.DataColumn("Nen2", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNen2)
+            Me.columnTsuki2 = New Global.System.Data.DataColumn("Tsuki2", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTsuki2)
+            Me.columnEra3 = New Global.System.Data.DataColumn("Era3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEra3)
+            Me.columnNen3 = New Global.System.Data.DataColumn("Nen3", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNen3)
+            Me.columnTsuki3 = New Global.System.Data.DataColumn("Tsuki3", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTsuki3)
+            Me.columnEra4 = New Global.System.Data.DataColumn("Era4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEra4)
+            Me.columnNen4 = New Global.System.Data.DataColumn("Nen4", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNen4)
+            Me.columnTsuki4 = New Global.System.Data.DataColumn("Tsuki4", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTsuki4)
+            Me.columnEra5 = New Global.System.Data.DataColumn("Era5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEra5)
+            Me.columnNen5 = New Global.System.Data.DataColumn("Nen5", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNen5)
+            Me.columnTsuki5 = New Global.System.Data.DataColumn("Tsuki5", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTsuki5)
+            Me.columnEra6 = New Global.System.Data.DataColumn("Era6", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEra6)
+            Me.columnNen6 = New Global.System.Data.DataColumn("Nen6", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNen6)
+            Me.columnTsuki6 = New Global.System.Data.DataColumn("Tsuki6", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTsuki6)
+            Me.columnEra7 = New Global.System.Data.DataColumn("Era7", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEra7)
+            Me.columnNen7 = New Global.System.Data.DataColumn("Nen7", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNen7)
+            Me.columnTsuki7 = New Global.System.Data.DataColumn("Tsuki7", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTsuki7)
+            Me.columnEra8 = New Global.System.Data.DataColumn("Era8", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEra8)
+            Me.columnNen8 = New Global.System.Data.DataColumn("Nen8", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNen8)
+            Me.columnTsuki8 = New Global.System.Data.DataColumn("Tsuki8", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTsuki8)
+            Me.columnEra9 = New Global.System.Data.DataColumn("Era9", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEra9)
+            Me.columnNen9 = New Global.System.Data.DataColumn("Nen9", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNen9)
+            Me.columnTsuki9 = New Global.System.Data.DataColumn("Tsuki9", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTsuki9)
+            Me.columnEra10 = New Global.System.Data.DataColumn("Era10", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEra10)
+            Me.columnNen10 = New Global.System.Data.DataColumn("Nen10", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNen10)
+            Me.columnTsuki10 = New Global.System.Data.DataColumn("Tsuki10", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTsuki10)
+            Me.columnEra11 = New Global.System.Data.DataColumn("Era11", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEra11)
+            Me.columnNen11 = New Global.System.Data.DataColumn("Nen11", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNen11)
+            Me.columnTsuki11 = New Global.System.Data.DataColumn("Tsuki11", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTsuki11)
+            Me.columnEra12 = New Global.System.Data.DataColumn("Era12", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEra12)
+            Me.columnNen12 = New Global.System.Data.DataColumn("Nen12", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNen12)
+            Me.columnTsuki12 = New Global.System.Data.DataColumn("Tsuki12", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTsuki12)
+            Me.CaseSensitive = True
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function NewC_ZaiNenkanShukeiHeaderRow() As C_ZaiNenkanShukeiHeaderRow
+            Return CType(Me.NewRow, C_ZaiNenkanShukeiHeaderRow)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New C_ZaiNenkanShukeiHeaderRow(builder)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(C_ZaiNenkanShukeiHeaderRow)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.C_ZaiNenkanShukeiHeaderRowChangedEvent) Is Nothing) Then
+                RaiseEvent C_ZaiNenkanShukeiHeaderRowChanged(Me, New C_ZaiNenkanShukeiHeaderRowChangeEvent(CType(e.Row, C_ZaiNenkanShukeiHeaderRow), e.Action))
+            End If
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.C_ZaiNenkanShukeiHeaderRowChangingEvent) Is Nothing) Then
+                RaiseEvent C_ZaiNenkanShukeiHeaderRowChanging(Me, New C_ZaiNenkanShukeiHeaderRowChangeEvent(CType(e.Row, C_ZaiNenkanShukeiHeaderRow), e.Action))
+            End If
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.C_ZaiNenkanShukeiHeaderRowDeletedEvent) Is Nothing) Then
+                RaiseEvent C_ZaiNenkanShukeiHeaderRowDeleted(Me, New C_ZaiNenkanShukeiHeaderRowChangeEvent(CType(e.Row, C_ZaiNenkanShukeiHeaderRow), e.Action))
+            End If
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.C_ZaiNenkanShukeiHeaderRowDeletingEvent) Is Nothing) Then
+                RaiseEvent C_ZaiNenkanShukeiHeaderRowDeleting(Me, New C_ZaiNenkanShukeiHeaderRowChangeEvent(CType(e.Row, C_ZaiNenkanShukeiHeaderRow), e.Action))
+            End If
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub RemoveC_ZaiNenkanShukeiHeaderRow(ByVal row As C_ZaiNenkanShukeiHeaderRow)
+            Me.Rows.Remove(row)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As CZaiNenkanShukeiHeaderData = New CZaiNenkanShukeiHeaderData()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "C_ZaiNenkanShukeiHeaderDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current, Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+
+                            Do While ((s1.Position <> s1.Length) _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+
+
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close()
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close()
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class C_ZaiNenkanShukeiHeaderRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableC_ZaiNenkanShukeiHeader As C_ZaiNenkanShukeiHeaderDataTable
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableC_ZaiNenkanShukeiHeader = CType(Me.Table, C_ZaiNenkanShukeiHeaderDataTable)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NKomonsakiID() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.KomonsakiIDColumn.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.KomonsakiIDColumn.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property KomonsakiID() As String
+            Get
+                Try
+                    Return NullReplace.NStr(Me(Me.tableC_ZaiNenkanShukeiHeader.KomonsakiIDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'KomonsakiID' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.KomonsakiIDColumn.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NKomonsakiName() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.KomonsakiNameColumn.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.KomonsakiNameColumn.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property KomonsakiName() As String
+            Get
+                Try
+                    Return NullReplace.NStr(Me(Me.tableC_ZaiNenkanShukeiHeader.KomonsakiNameColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'KomonsakiName' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.KomonsakiNameColumn.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NTitle() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.TitleColumn.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.TitleColumn.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Title() As String
+            Get
+                Try
+                    Return NullReplace.NStr(Me(Me.tableC_ZaiNenkanShukeiHeader.TitleColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Title' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.TitleColumn.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NFromJigyoNendoGengo() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.FromJigyoNendoGengoColumn.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.FromJigyoNendoGengoColumn.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property FromJigyoNendoGengo() As String
+            Get
+                Try
+                    Return NullReplace.NStr(Me(Me.tableC_ZaiNenkanShukeiHeader.FromJigyoNendoGengoColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'FromJigyoNendoGengo' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.FromJigyoNendoGengoColumn.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NFromJigyoNendoYear() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.FromJigyoNendoYearColumn.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.FromJigyoNendoYearColumn.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property FromJigyoNendoYear() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.FromJigyoNendoYearColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'FromJigyoNendoYear' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.FromJigyoNendoYearColumn.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NFromJigyoNendoMonth() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.FromJigyoNendoMonthColumn.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.FromJigyoNendoMonthColumn.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property FromJigyoNendoMonth() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.FromJigyoNendoMonthColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'FromJigyoNendoMonth' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.FromJigyoNendoMonthColumn.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NFromJigyoNendoDay() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.FromJigyoNendoDayColumn.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.FromJigyoNendoDayColumn.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property FromJigyoNendoDay() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.FromJigyoNendoDayColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'FromJigyoNendoDay' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.FromJigyoNendoDayColumn.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NToJigyoNendoGengo() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.ToJigyoNendoGengoColumn.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.ToJigyoNendoGengoColumn.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property ToJigyoNendoGengo() As String
+            Get
+                Try
+                    Return NullReplace.NStr(Me(Me.tableC_ZaiNenkanShukeiHeader.ToJigyoNendoGengoColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'ToJigyoNendoGengo' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.ToJigyoNendoGengoColumn.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NToJigyoNendoYear() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.ToJigyoNendoYearColumn.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.ToJigyoNendoYearColumn.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property ToJigyoNendoYear() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.ToJigyoNendoYearColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'ToJigyoNendoYear' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.ToJigyoNendoYearColumn.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NToJigyoNendoMonth() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.ToJigyoNendoMonthColumn.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.ToJigyoNendoMonthColumn.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property ToJigyoNendoMonth() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.ToJigyoNendoMonthColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'ToJigyoNendoMonth' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.ToJigyoNendoMonthColumn.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NToJigyoNendoDay() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.ToJigyoNendoDayColumn.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.ToJigyoNendoDayColumn.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property ToJigyoNendoDay() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.ToJigyoNendoDayColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'ToJigyoNendoDay' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.ToJigyoNendoDayColumn.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NOutputGengo() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.OutputGengoColumn.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.OutputGengoColumn.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property OutputGengo() As String
+            Get
+                Try
+                    Return NullReplace.NStr(Me(Me.tableC_ZaiNenkanShukeiHeader.OutputGengoColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'OutputGengo' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.OutputGengoColumn.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NOutputNen() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.OutputNenColumn.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.OutputNenColumn.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property OutputNen() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.OutputNenColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'OutputNen' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.OutputNenColumn.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NOutputTsuki() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.OutputTsukiColumn.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.OutputTsukiColumn.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property OutputTsuki() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.OutputTsukiColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'OutputTsuki' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.OutputTsukiColumn.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NOutputTsukisu() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.OutputTsukisuColumn.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.OutputTsukisuColumn.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property OutputTsukisu() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.OutputTsukisuColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'OutputTsukisu' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.OutputTsukisuColumn.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NTanni() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.TanniColumn.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.TanniColumn.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Tanni() As String
+            Get
+                Try
+                    Return NullReplace.NStr(Me(Me.tableC_ZaiNenkanShukeiHeader.TanniColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Tanni' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.TanniColumn.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NEra1() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Era1Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Era1Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Era1() As String
+            Get
+                Try
+                    Return NullReplace.NStr(Me(Me.tableC_ZaiNenkanShukeiHeader.Era1Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Era1' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Era1Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNen1() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Nen1Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Nen1Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Nen1() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.Nen1Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Nen1' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Nen1Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NTsuki1() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki1Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki1Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Tsuki1() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki1Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Tsuki1' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki1Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NEra2() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Era2Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Era2Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Era2() As String
+            Get
+                Try
+                    Return NullReplace.NStr(Me(Me.tableC_ZaiNenkanShukeiHeader.Era2Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Era2' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Era2Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNen2() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Nen2Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Nen2Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Nen2() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.Nen2Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Nen2' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Nen2Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NTsuki2() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki2Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki2Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Tsuki2() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki2Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Tsuki2' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki2Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NEra3() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Era3Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Era3Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Era3() As String
+            Get
+                Try
+                    Return NullReplace.NStr(Me(Me.tableC_ZaiNenkanShukeiHeader.Era3Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Era3' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Era3Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNen3() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Nen3Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Nen3Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Nen3() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.Nen3Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Nen3' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Nen3Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NTsuki3() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki3Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki3Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Tsuki3() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki3Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Tsuki3' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki3Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NEra4() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Era4Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Era4Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Era4() As String
+            Get
+                Try
+                    Return NullReplace.NStr(Me(Me.tableC_ZaiNenkanShukeiHeader.Era4Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Era4' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Era4Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNen4() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Nen4Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Nen4Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Nen4() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.Nen4Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Nen4' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Nen4Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NTsuki4() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki4Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki4Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Tsuki4() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki4Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Tsuki4' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki4Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NEra5() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Era5Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Era5Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Era5() As String
+            Get
+                Try
+                    Return NullReplace.NStr(Me(Me.tableC_ZaiNenkanShukeiHeader.Era5Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Era5' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Era5Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNen5() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Nen5Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Nen5Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Nen5() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.Nen5Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Nen5' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Nen5Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NTsuki5() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki5Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki5Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Tsuki5() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki5Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Tsuki5' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki5Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NEra6() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Era6Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Era6Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Era6() As String
+            Get
+                Try
+                    Return NullReplace.NStr(Me(Me.tableC_ZaiNenkanShukeiHeader.Era6Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Era6' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Era6Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNen6() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Nen6Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Nen6Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Nen6() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.Nen6Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Nen6' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Nen6Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NTsuki6() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki6Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki6Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Tsuki6() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki6Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Tsuki6' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki6Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NEra7() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Era7Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Era7Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Era7() As String
+            Get
+                Try
+                    Return NullReplace.NStr(Me(Me.tableC_ZaiNenkanShukeiHeader.Era7Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Era7' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Era7Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNen7() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Nen7Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Nen7Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Nen7() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.Nen7Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Nen7' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Nen7Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NTsuki7() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki7Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki7Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Tsuki7() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki7Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Tsuki7' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki7Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NEra8() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Era8Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Era8Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Era8() As String
+            Get
+                Try
+                    Return NullReplace.NStr(Me(Me.tableC_ZaiNenkanShukeiHeader.Era8Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Era8' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Era8Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNen8() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Nen8Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Nen8Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Nen8() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.Nen8Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Nen8' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Nen8Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NTsuki8() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki8Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki8Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Tsuki8() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki8Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Tsuki8' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki8Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NEra9() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Era9Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Era9Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Era9() As String
+            Get
+                Try
+                    Return NullReplace.NStr(Me(Me.tableC_ZaiNenkanShukeiHeader.Era9Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Era9' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Era9Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNen9() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Nen9Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Nen9Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Nen9() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.Nen9Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Nen9' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Nen9Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NTsuki9() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki9Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki9Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Tsuki9() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki9Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Tsuki9' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki9Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NEra10() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Era10Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Era10Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Era10() As String
+            Get
+                Try
+                    Return NullReplace.NStr(Me(Me.tableC_ZaiNenkanShukeiHeader.Era10Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Era10' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Era10Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNen10() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Nen10Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Nen10Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Nen10() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.Nen10Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Nen10' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Nen10Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NTsuki10() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki10Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki10Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Tsuki10() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki10Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Tsuki10' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki10Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NEra11() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Era11Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Era11Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Era11() As String
+            Get
+                Try
+                    Return NullReplace.NStr(Me(Me.tableC_ZaiNenkanShukeiHeader.Era11Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Era11' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Era11Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNen11() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Nen11Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Nen11Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Nen11() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.Nen11Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Nen11' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Nen11Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NTsuki11() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki11Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki11Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Tsuki11() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki11Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Tsuki11' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki11Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NEra12() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Era12Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Era12Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Era12() As String
+            Get
+                Try
+                    Return NullReplace.NStr(Me(Me.tableC_ZaiNenkanShukeiHeader.Era12Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Era12' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As String)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Era12Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NNen12() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Nen12Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Nen12Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Nen12() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.Nen12Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Nen12' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Nen12Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Property NTsuki12() As Object
+            Get
+                Return Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki12Column.ColumnName)
+            End Get
+            Set(ByVal value As Object)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki12Column.ColumnName) = value
+            End Set
+        End Property
+
+        Public Property Tsuki12() As Integer
+            Get
+                Try
+                    Return NullReplace.NInt(Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki12Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNenkanShukeiHeader' にある列 'Tsuki12' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set(ByVal value As Integer)
+                Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki12Column.ColumnName) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsKomonsakiIDNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.KomonsakiIDColumn.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetKomonsakiIDNull()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.KomonsakiIDColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsKomonsakiNameNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.KomonsakiNameColumn.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetKomonsakiNameNull()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.KomonsakiNameColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsTitleNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.TitleColumn.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetTitleNull()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.TitleColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsFromJigyoNendoGengoNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.FromJigyoNendoGengoColumn.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetFromJigyoNendoGengoNull()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.FromJigyoNendoGengoColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsFromJigyoNendoYearNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.FromJigyoNendoYearColumn.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetFromJigyoNendoYearNull()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.FromJigyoNendoYearColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsFromJigyoNendoMonthNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.FromJigyoNendoMonthColumn.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetFromJigyoNendoMonthNull()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.FromJigyoNendoMonthColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsFromJigyoNendoDayNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.FromJigyoNendoDayColumn.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetFromJigyoNendoDayNull()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.FromJigyoNendoDayColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsToJigyoNendoGengoNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.ToJigyoNendoGengoColumn.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetToJigyoNendoGengoNull()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.ToJigyoNendoGengoColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsToJigyoNendoYearNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.ToJigyoNendoYearColumn.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetToJigyoNendoYearNull()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.ToJigyoNendoYearColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsToJigyoNendoMonthNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.ToJigyoNendoMonthColumn.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetToJigyoNendoMonthNull()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.ToJigyoNendoMonthColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsToJigyoNendoDayNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.ToJigyoNendoDayColumn.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetToJigyoNendoDayNull()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.ToJigyoNendoDayColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsOutputGengoNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.OutputGengoColumn.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetOutputGengoNull()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.OutputGengoColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsOutputNenNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.OutputNenColumn.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetOutputNenNull()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.OutputNenColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsOutputTsukiNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.OutputTsukiColumn.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetOutputTsukiNull()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.OutputTsukiColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsOutputTsukisuNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.OutputTsukisuColumn.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetOutputTsukisuNull()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.OutputTsukisuColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsTanniNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.TanniColumn.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetTanniNull()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.TanniColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsEra1Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Era1Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetEra1Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Era1Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNen1Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Nen1Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNen1Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Nen1Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsTsuki1Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Tsuki1Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetTsuki1Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki1Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsEra2Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Era2Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetEra2Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Era2Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNen2Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Nen2Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNen2Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Nen2Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsTsuki2Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Tsuki2Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetTsuki2Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki2Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsEra3Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Era3Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetEra3Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Era3Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNen3Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Nen3Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNen3Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Nen3Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsTsuki3Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Tsuki3Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetTsuki3Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki3Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsEra4Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Era4Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetEra4Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Era4Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNen4Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Nen4Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNen4Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Nen4Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsTsuki4Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Tsuki4Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetTsuki4Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki4Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsEra5Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Era5Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetEra5Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Era5Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNen5Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Nen5Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNen5Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Nen5Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsTsuki5Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Tsuki5Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetTsuki5Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki5Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsEra6Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Era6Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetEra6Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Era6Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNen6Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Nen6Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNen6Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Nen6Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsTsuki6Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Tsuki6Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetTsuki6Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki6Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsEra7Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Era7Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetEra7Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Era7Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNen7Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Nen7Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNen7Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Nen7Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsTsuki7Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Tsuki7Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetTsuki7Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki7Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsEra8Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Era8Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetEra8Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Era8Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNen8Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Nen8Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNen8Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Nen8Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsTsuki8Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Tsuki8Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetTsuki8Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki8Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsEra9Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Era9Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetEra9Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Era9Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNen9Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Nen9Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNen9Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Nen9Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsTsuki9Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Tsuki9Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetTsuki9Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki9Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsEra10Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Era10Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetEra10Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Era10Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNen10Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Nen10Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNen10Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Nen10Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsTsuki10Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Tsuki10Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetTsuki10Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki10Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsEra11Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Era11Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetEra11Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Era11Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNen11Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Nen11Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNen11Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Nen11Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsTsuki11Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Tsuki11Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetTsuki11Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki11Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsEra12Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Era12Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetEra12Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Era12Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsNen12Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Nen12Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetNen12Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Nen12Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Function IsTsuki12Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiNenkanShukeiHeader.Tsuki12Column.ColumnName)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub SetTsuki12Null()
+            Me(Me.tableC_ZaiNenkanShukeiHeader.Tsuki12Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+    Public Class C_ZaiNenkanShukeiHeaderRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As C_ZaiNenkanShukeiHeaderRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub New(ByVal row As C_ZaiNenkanShukeiHeaderRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New()
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Row() As C_ZaiNenkanShukeiHeaderRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+End Class

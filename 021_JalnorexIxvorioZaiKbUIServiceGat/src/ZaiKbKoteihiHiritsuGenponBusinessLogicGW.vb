@@ -1,0 +1,46 @@
+Option Strict On
+Option Explicit On
+
+Imports Jalnorex.Ixvorio.Framework.Data
+Imports Jalnorex.Ixvorio.Framework.UI.ServiceGateway
+Imports Jalnorex.Ixvorio.Zai.Kb.Data
+
+''' <summary>
+''' Same shape as ZaiKbKoteihiHiritsuBusinessLogicGW, but over
+''' ZaiKbKoteihiHiritsuGenponResultData. GetData's answer is the value Invoke returns, cast to
+''' that type, not the dataResult argument. SetData discards any value Invoke returns.
+''' </summary>
+Public Class ZaiKbKoteihiHiritsuGenponBusinessLogicGW
+
+    Inherits ServiceGatewayBase
+
+
+    ''' <summary>
+    ''' Ｄ/Ｂリスト画面の登録時、検索実行時に
+    ''' １行選択に対応したデータを出力する。
+    ''' </summary>
+    ''' <param name="userContext">ユーザコンテキスト</param>
+    ''' <param name="dataResult">ZaiKbKoteihiHiritsuGenponResultDataを選択された行で更新して渡す。PK情報を元にサービス内では再度検索する</param>
+    ''' <returns>ZaiKbKoteihiHiritsuGenponResultData</returns>
+    ''' <remarks></remarks>
+    Public Function GetData(ByVal userContext As _
+                      UserContextData, ByVal dataResult As ZaiKbKoteihiHiritsuGenponResultData) As ZaiKbKoteihiHiritsuGenponResultData
+        '2:Invoke実行 (3_0:ダイアログ表示)
+        Return _
+            CType(Invoke(userContext, "GetData", dataResult), ZaiKbKoteihiHiritsuGenponResultData)
+    End Function
+
+
+    ''' <summary>
+    ''' (記入欄、新規登録、更新、複写）の初期表示時に
+    ''' 実データにて表示をおこなう。
+    ''' </summary>
+    ''' <param name="userContext">ユーザコンテキスト</param>
+    ''' <param name="dataResult">初期的に表示したいビジネスデータをBusinessBaseで設定する</param>
+    ''' <remarks></remarks>
+    Public Sub SetData(ByVal userContext As _
+                       UserContextData, ByVal dataResult As ZaiKbKoteihiHiritsuGenponResultData)
+        '2:Invoke実行 (4_0:初期表示)
+        Invoke(userContext, "SetData", dataResult)
+    End Sub
+End Class

@@ -1,0 +1,30 @@
+Option Strict On
+Option Explicit On
+
+Imports Jalnorex.Ixvorio.Framework.Data
+Imports Jalnorex.Ixvorio.Framework.UI.ServiceGateway
+Imports Jalnorex.Ixvorio.Zai.Kb.Data
+
+''' <summary>
+''' Month-range gateway whose result is cast to ZaiKbRengetsuSonnekihyoOutputResultData. The
+''' range is forwarded unchanged; nothing here checks that tsukisuFrom is at most tsukisuTo.
+''' </summary>
+Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogicGW
+
+Inherits ServiceGatewayBase
+
+''' <summary>
+''' レポートデータの生成を行う。
+''' </summary>
+''' <param name="userContext">コンテキスト情報</param>
+''' <returns>レポートの出力結果</returns>
+''' <remarks></remarks>
+Public Function CreateReportData(ByVal userContext As _
+                        UserContextData, ByVal tsukisuFrom As Integer, ByVal tsukisuTo As Integer) _
+As ZaiKbRengetsuSonnekihyoOutputResultData
+        '2:Invoke実行 (2_0:出力)
+        Return _
+            CType(Invoke(userContext, "CreateReportData", tsukisuFrom, tsukisuTo),  _
+                  ZaiKbRengetsuSonnekihyoOutputResultData)
+    End Function
+End Class

@@ -1,0 +1,6 @@
+Imports Jalnorex.Ixvorio.Framework.DataAccess
+Imports Jalnorex.Ixvorio.Zai.Fw.DataAccess
+Partial Public Class ZaiFw2KessanTaishoKojoMeisaiDac
+    Inherits ZaiDacBase
+
+End Class

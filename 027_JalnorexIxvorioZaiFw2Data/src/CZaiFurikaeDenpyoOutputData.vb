@@ -1,0 +1,3 @@
+Partial Public Class CZaiFurikaeDenpyoOutputData
+    Inherits Global.System.Data.DataSet
+End Class

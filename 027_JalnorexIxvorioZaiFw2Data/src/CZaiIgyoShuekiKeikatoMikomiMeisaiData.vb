@@ -1,0 +1,6 @@
+Partial Class CZaiIgyoShuekiKeikatoMikomiMeisaiData
+    Partial Class C_ZaiIgyoShuekiKeikatoMikomiMeisaiDataTable
+
+    End Class
+
+End Class

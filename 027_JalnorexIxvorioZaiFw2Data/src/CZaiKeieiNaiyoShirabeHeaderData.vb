@@ -1,0 +1,6 @@
+Option Explicit On
+
+Imports System
+
+Partial public Class CZaiKeieiNaiyoShirabeHeaderData
+End class

@@ -1,0 +1,4 @@
+Partial Public Class CZaiShisanhyoFormHeaderData
+
+
+End Class

@@ -1,0 +1,71 @@
+''' <summary>
+''' ZaiFw2（サーバー）を使用するモジュール側で参照するコンスト定義を保持するクラス
+''' </summary>
+Public Class ZaiFw2Const
+
+
+    ''' <summary>科目内部ID(変換対価未払金未収金)を使用する勘定科目</summary>
+    Public Shared UseHenkanTaikaKazeiKbnKamoku As System.Collections.ObjectModel.ReadOnlyCollection(Of String)
+
+    ''' <summary>
+    ''' Runs once, before ZaiFw2Const is first used. The ReadOnlyCollection wraps the array, so
+    ''' callers cannot add, remove or replace entries through the collection.
+    ''' </summary>
+    Shared Sub New()
+        ' kamoku(4) declares five elements, indexes 0 to 4. The bound must grow with every
+        ' code added below, or the next assignment throws IndexOutOfRangeException.
+        Dim kamoku(4) As String
+        kamoku(0) = "31112200037000"
+        kamoku(1) = "41507000062000"
+        kamoku(2) = "31122000006000"
+        kamoku(3) = "31112200078000"
+        kamoku(4) = "41507000077000"
+        ' The codes are strings, so any leading and trailing zeros are kept exactly as
+        ' written.
+        UseHenkanTaikaKazeiKbnKamoku = New System.Collections.ObjectModel.ReadOnlyCollection(Of String)(kamoku)
+    End Sub
+
+    ''' <summary>仕訳入力課税区分エラーフラグ</summary>
+    Public Enum ShiwakeKazeiKbnErrorCode
+        ''' <summary>入力区分エラー</summary>
+        InpuKbnError = 1
+        ''' <summary>税率区分エラー</summary>
+        ZeiritsuKbnError = 2
+        ''' <summary>課税区分エラー</summary>
+        KariKazeiKbnError = 4
+        ''' <summary>入力区分エラー</summary>
+        KariInputKbnError = 8
+        ''' <summary>税率区分エラー</summary>
+        KariZeiritsuKbnError = 16
+        ''' <summary>請求区分起票エラー</summary>
+        KariSeikyuKbnError = 32
+        ''' <summary>課税区分エラー</summary>
+        KashiKazeiKbnError = 64
+        ''' <summary>入力区分エラー</summary>
+        KashiInputKbnError = 128
+        ''' <summary>税率区分エラー</summary>
+        KashiZeiritsuKbnError = 256
+        ''' <summary>請求区分起票エラー</summary>
+        KashiSeikyuKbnError = 512
+    End Enum
+
+    ''' <summary>
+    ''' Fintechサムネイルコントロール
+    ''' </summary>
+    Public Class FintechThumbnailControl
+        ''' <summary>
+        ''' FintechAnalysisステータス
+        ''' </summary>
+        Public Enum Status As Integer
+            ''' <summary>なし</summary>
+            None = 0
+            ''' <summary>済み</summary>
+            Already = 1
+            ''' <summary>再解析可能</summary>
+            Reparseable = 2
+            ''' <summary>ロック中</summary>
+            Lock = 3
+        End Enum
+
+    End Class
+End Class

@@ -1,0 +1,7 @@
+Partial Public Class CZaiSpHistoryMasterData
+
+	Partial Class C_ZaiSpHistoryMasterDataTable
+
+	End Class
+
+End Class

@@ -1,0 +1,64 @@
+Partial Class frmZaiGtShisanhyoOutput
+    Inherits Zai.Fw.Report.frmZaiFwPrintShijiBase
+
+    Friend WithEvents uclUchiwakesho As Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents gpbChohyoSelectA4 As Framework.UI.JalnorexGroupBox
+    Friend WithEvents pnlSeizouGenkaHoukokusho As Framework.UI.JalnorexPanel
+    Friend WithEvents optSeizouGenkaHoukokusho1 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optSeizouGenkaHoukokusho0 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents pnlSonnekiKeisanshoA4 As Framework.UI.JalnorexPanel
+    Friend WithEvents optSonnekiKeisanshoA41 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optSonnekiKeisanshoA40 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents pnlTaishakuTaishohyoA4 As Framework.UI.JalnorexPanel
+    Friend WithEvents optTaishakuTaishohyoA41 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optTaishakuTaishohyoA40 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents uclSeizouGenkaHoukokusho As Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents uclSonnekiKeisanshoA4 As Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents uclTaishakuTaishohyoA4 As Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents pnlA4 As Framework.UI.JalnorexPanel
+    Friend WithEvents gpbChohyoSelectEigyo As Framework.UI.JalnorexGroupBox
+    Friend WithEvents pnlShisanFusaicho As Framework.UI.JalnorexPanel
+    Friend WithEvents optShisanFusaicho1 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optShisanFusaicho0 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents pnlEigyoShushihyo As Framework.UI.JalnorexPanel
+    Friend WithEvents optEigyoShushihyo1 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optEigyoShushihyo0 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents uclShisanFusaicho As Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents uclEigyoShushihyo As Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents pnlEigyo As Framework.UI.JalnorexPanel
+    Friend WithEvents pnlOutputKbn As Framework.UI.JalnorexPanel
+    Friend WithEvents optOutputKbn3 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optOutputKbn2 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optOutputKbn1 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optOutputKbn0 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents uclOutputKbn As Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents pnlEigyoOutputKbn As Framework.UI.JalnorexPanel
+    Friend WithEvents optEigyoOutputKbn1 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optEigyoOutputKbn0 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents uclEigyoOutputKbn As Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents gpbChohyoSelectHakushi As Framework.UI.JalnorexGroupBox
+    Friend WithEvents pnlSonnekiKeisanshoHakushi As Framework.UI.JalnorexPanel
+    Friend WithEvents optSonnekiKeisanshoHakushi1 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optSonnekiKeisanshoHakushi0 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents pnlTaishakuTaishohyoHakushi As Framework.UI.JalnorexPanel
+    Friend WithEvents optTaishakuTaishohyoHakushi1 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optTaishakuTaishohyoHakushi0 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents uclSonnekiKeisanshoHakushi As Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents uclTaishakuTaishohyoHakushi As Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents pnlHakushi As Framework.UI.JalnorexPanel
+    Friend WithEvents pnlForm As Framework.UI.JalnorexPanel
+    Friend WithEvents gpbChohyoSelectForm As Framework.UI.JalnorexGroupBox
+    Friend WithEvents pnlUchiwakemeisaisho As Framework.UI.JalnorexPanel
+    Friend WithEvents optUchiwakemeisaisho0 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optUchiwakemeisaisho1 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents uclUchiwakemeisaisho As Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents pnlSonnekiKeisanshoForm As Framework.UI.JalnorexPanel
+    Friend WithEvents optSonnekiKeisanshoForm1 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optSonnekiKeisanshoForm0 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents pnlTaishakuTaishohyoForm As Framework.UI.JalnorexPanel
+    Friend WithEvents optTaishakuTaishohyoForm1 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optTaishakuTaishohyoForm0 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents uclSonnekiKeisanshoForm As Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents uclTaishakuTaishohyoForm As Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+
+End Class

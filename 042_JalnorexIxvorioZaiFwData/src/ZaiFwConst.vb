@@ -1,0 +1,813 @@
+''' <summary>
+''' Holds the shared codes and enums for the ledger framework; nested types are reached through this
+''' class, e.g. ZaiFwConst.DenshiChobo.ActionKbn.Add.
+''' </summary>
+Public Class ZaiFwConst
+    ''' <summary>
+    ''' 伝票帳に関する定数を定義します。
+    ''' </summary>
+    ''' <remarks></remarks>
+    Public MustInherit Class DenshiChobo
+        ''' <summary>
+        ''' 伝票帳アクションに関する定数を定義します。
+        ''' </summary>
+        ''' <remarks></remarks>
+        Public Structure ActionKbn
+
+            ''' <summary>
+            ''' 追加。
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const Add As String = "00"
+
+            ''' <summary>
+            ''' 更新。
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const Modify As String = "01"
+
+            ''' <summary>
+            ''' 削除。
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const Delete As String = "02"
+
+            ''' <summary>
+            ''' 使用。
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const Use As String = "03"
+
+            ''' <summary>
+            ''' 不使用。
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const Unuse As String = "04"
+
+
+            ’’’ <summary>
+            ’’’ 完全削除。
+            ’’’ </summary>
+            ’’’ <remarks></remarks>
+            Public Const CompletedDelete As String = "05"
+
+            ''' <summary>
+            ''' 使用開始。
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const StartUse As String = "20"
+
+            ''' <summary>
+            ''' 使用停止。
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const StopUse As String = "21"
+
+        End Structure
+#Region "操作機能区分"
+        ''' <summary>
+        ''' 伝票帳アクション機能区分を表す定数を定義します。
+        ''' </summary>
+        ''' <remarks></remarks>
+        Public Structure ActionKinoKbn
+
+            ''' <summary>
+            ''' 仕訳入力
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const ShiwakeInput As String = "00"
+            ''' <summary>
+            ''' 自動棚卸
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const JidoTanaoroshi As String = "01"
+            ''' <summary>
+            ''' ベリファイ
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const Verify As String = "02"
+            ''' <summary>
+            ''' スマート入力
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const SmartInput As String = "03"
+            ''' <summary>
+            ''' 現価取込み
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const GenkaImport As String = "04"
+            ''' <summary>
+            ''' 分散反映
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const BunsanHanei As String = "05"
+            ''' <summary>
+            ''' 番号付け
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const Numbering As String = "10"
+            ''' <summary>
+            ''' 一括置換
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const IkkatsuChikan As String = "11"
+            ''' <summary>
+            ''' 仕訳消去
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const ShiwakeErase As String = "12"
+            ''' <summary>
+            ''' 課税区分設定
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const SetKazeiKbn As String = "13"
+            ''' <summary>
+            ''' 仕訳取込み
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const ShiwakeImport As String = "14"
+            ''' <summary>
+            ''' 仕訳重複チェック
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const ShiwakeOverlapCheck As String = "15"
+            ''' <summary>
+            ''' 本支店振替
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const HonShitenMerge As String = "16"
+            ''' <summary>
+            ''' ベーシックセッティング
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const BasincSetting As String = "17"
+            ''' <summary>
+            ''' 残高計算
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const ZandakaCalc As String = "18"
+            ''' <summary>
+            ''' 振替
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const Transfer As String = "19"
+            ''' <summary>
+            ''' 通信
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const Tsushin As String = "90"
+            ''' <summary>
+            ''' PAP-Win
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const PAPWin As String = "99"
+        End Structure
+#End Region
+        ''' <summary>
+        ''' 伝票帳マスタに関する定数を定義します。
+        ''' </summary>
+        ''' <remarks></remarks>
+        Public Structure MasterKbn
+            ''' <summary>
+            ''' 勘定科目
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const KanjoKamoku As String = "0"
+
+            ''' <summary>
+            ''' 補助科目
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const HojoKamoku As String = "1"
+
+            ''' <summary>
+            ''' 部門
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const Bumon As String = "2"
+
+            ''' <summary>
+            ''' 共通費部門
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const KyotsuhiBumon As String = "3"
+
+            ''' <summary>
+            ''' プロジェクト
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const Project As String = "4"
+
+            ''' <summary>
+            ''' プロジェクト勘定設定
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Const ProjectKansetsu As String = "5"
+
+        End Structure
+    End Class
+
+    ''' <summary>
+    ''' Code for automatic tax-rate selection; ZeiritsuKbnJidouSetteiName below is its display text,
+    ''' so change the two together.
+    ''' </summary>
+    Public Const ZeiritsuKbnJidouSettei = "*"
+    Public Const ZeiritsuKbnJidouSetteiName = "自動設定"
+
+    ''' <summary>
+    ''' Tax-rate code for an unknown category; it is a one-character string, so compare it as text,
+    ''' not as a number.
+    ''' </summary>
+    Public Const ZeiritsuKbnUnKnown = "9"
+
+    ''' <summary>
+    ''' 特定の課税区分を表す定数を定義します。
+    ''' </summary>
+    Public MustInherit Class Invoice
+        ''' <summary>
+        ''' 課税区分別印字色を定義します。
+        ''' </summary>
+        Public Enum ColorPattern As Integer
+            ''' <summary>
+            ''' 特例税額控除課税区分に適用される印字色を表したものです。
+            ''' </summary>
+            Tokurei = &HFFFF00
+            ''' <summary>
+            ''' 経過措置課税区分に適用される印字色を表したものです。
+            ''' </summary>
+            Keikasochi = &HFF8C00
+            ''' <summary>
+            ''' 経過措置(決算のみ)課税区分に適用される印字色を表したものです。
+            ''' </summary>
+            KeikasochiKimatsu = &H9ACD32
+        End Enum
+    End Class
+
+
+    ''' <summary>
+    ''' ガイドコンポーネント番号を表す定数を定義します。
+    ''' </summary>
+    Public Enum ImplantGuideNumber
+        ''' <summary>
+        ''' 勘定科目ガイドコンポーネントに対する番号を表す定数を定義します。
+        ''' </summary>
+        KamokuGuide = 0
+        ''' <summary>
+        ''' 補助科目ガイドコンポーネントに対する番号を表す定数を定義します。
+        ''' </summary>
+        HojoGuide = 1
+        ''' <summary>
+        ''' 部門ガイドコンポーネントに対する番号を表す定数を定義します。
+        ''' </summary>
+        BumonGuide = 2
+        ''' <summary>
+        ''' 入力区分ガイドコンポーネントに対する番号を表す定数を定義します。
+        ''' </summary>
+        InputKbnGuide = 3
+        ''' <summary>
+        ''' 税率区分ガイドコンポーネントに対する番号を表す定数を定義します。
+        ''' </summary>
+        ZeiritsuKbnGuide = 4
+        ''' <summary>
+        ''' 課税区分ガイドコンポーネントに対する番号を表す定数を定義します。
+        ''' </summary>
+        KazeiKbnGuide = 5
+        ''' <summary>
+        ''' 請求区分ガイドコンポーネントに対する番号を表す定数を定義します。
+        ''' </summary>
+        SeikyuKbnGuide = 6
+        ''' <summary>
+        ''' 連想適用ガイドコンポーネントに対する番号を表す定数を定義します。
+        ''' </summary>
+        RensoTekiyoGuide = 7
+        ''' <summary>
+        ''' キー適用ガイドコンポーネントに対する番号を表す定数を定義します。
+        ''' </summary>
+        KeyTekiyoGuide = 8
+        ''' <summary>
+        ''' コード適用ガイドコンポーネントに対する番号を表す定数を定義します。
+        ''' </summary>
+        CodeTekiyoGuide = 9
+        ''' <summary>
+        ''' 単一仕訳ガイドコンポーネントに対する番号を表す定数を定義します。
+        ''' </summary>
+        TannitsuJishoGuide = 10
+        ''' <summary>
+        ''' 振替仕訳ガイドコンポーネントに対する番号を表す定数を定義します。
+        ''' </summary>
+        FurikaeJishoGuide = 11
+        ''' <summary>
+        ''' 取引ガイドコンポーネントに対する番号を表す定数を定義します。
+        ''' </summary>
+        TorihikiGuide = 12
+        ''' <summary>
+        ''' 仕訳スタッカーガイドコンポーネントに対する番号を表す定数を定義します。
+        ''' </summary>
+        ShiwakeStackerGuide = 13
+    End Enum
+
+    ''' <summary>
+    ''' BankingOnline取込みサービスを表す定数を定義します。
+    ''' </summary>
+    Public Class SharedImport
+
+        ''' <summary>
+        ''' Must keep the same value as the constant named in the trailing note; changing only one
+        ''' of them breaks the link between the two.
+        ''' </summary>
+        Public Const OverpaymentAiteKamokuNaibuID As Integer = -9999 '利益ConstantsのAiteKamokuNaibuIDの値と連動
+        ''' <summary>
+        ''' 取込み元システムID区分を定義します。
+        ''' </summary>
+        ''' <remarks></remarks>
+        Public Class ServiceType
+            Inherits StringConstBaseType(Of ServiceType)
+            ''' <summary>
+            ''' スマート蔵
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly SmartStorage As New ServiceType("001")
+            ''' <summary>
+            ''' スマ請求
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly SmartSeikyuKanri As New ServiceType("002")
+            ''' <summary>
+            ''' billOne
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly BillOne As New ServiceType("B01")
+            ''' <summary>
+            ''' 通帳・レシート
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly PassBookReceipt As New ServiceType("F01")
+
+            ''' <summary>
+            ''' コンストラクタ
+            ''' </summary>
+            ''' <param name="value">系統頭デフォ　文字列を受け取ります。</param>
+            ''' <remarks></remarks>
+            Private Sub New(ByVal value As String)
+                ' Private, so the four shared fields above are the only ServiceType instances and
+                ' FromString can find every one of them.
+                MyBase.New(value)
+            End Sub
+        End Class
+
+        ''' <summary>
+        ''' データ区分を定義します。
+        ''' </summary>
+        ''' <remarks></remarks>
+        Public Class DataClass
+            Inherits StringConstBaseType(Of DataClass)
+            ''' <summary>
+            ''' レシート
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly Receipt As New DataClass("001")
+            ''' <summary>
+            ''' 請求書
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly Invoice As New DataClass("003")
+            ''' <summary>
+            ''' クレジットカード
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly Credit As New DataClass("004")
+            ''' <summary>
+            ''' 通帳
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly Passbook As New DataClass("005")
+            ''' <summary>
+            ''' 帳簿
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly AccountingBook As New DataClass("006")
+            ''' <summary>
+            ''' 売掛台帳
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly Receivable As New DataClass("100")
+            ''' <summary>
+            ''' 売掛台帳（入金）
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly ReceivableDeposit As New DataClass("101")
+            ''' <summary>
+            ''' 売掛台帳（入金消込）
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly DepositCancell As New DataClass("102")
+            ''' <summary>
+            ''' コンストラクタ
+            ''' </summary>
+            ''' <param name="value">系統頭デフォ　文字列を受け取ります。</param>
+            ''' <remarks></remarks>
+            Private Sub New(ByVal value As String)
+                ' Private, so only the eight shared fields above exist; FromString("100") returns
+                ' Receivable, while an unknown code returns Nothing.
+                MyBase.New(value)
+            End Sub
+        End Class
+
+        ''' <summary>
+        ''' インポートされた決済データの決済手段を定義します。
+        ''' </summary>
+        ''' <remarks>初期値は全てBillOne</remarks>
+        Public Class Payment
+            Inherits StringConstBaseType(Of Payment)
+#Region "現金"
+            ''' <summary>
+            ''' Payment codes differ in width ("1", "A1", "C01") and matching is exact, so "01" does
+            ''' not find Cash.
+            ''' </summary>
+            Public Shared ReadOnly Cash As New Payment("1")
+#End Region
+#Region "将来的な決済手段(領域確保)"
+            ''' <summary>
+            ''' クレジット
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly Credit As New Payment("2")
+            ''' <summary>
+            ''' チャージ決済
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly ChargePayment As New Payment("3")
+            ''' <summary>
+            ''' デビットカード
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly DebitCard As New Payment("4")
+#End Region
+#Region "通帳"
+            ''' <summary>
+            ''' 出金
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly PassBook_Deposit As New Payment("A1")
+            ''' <summary>
+            ''' 入金
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly PassBook_Withdrawals As New Payment("A2")
+#End Region
+#Region "billOne"
+            ''' <summary>
+            ''' billOne(銀行振込)
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly BillOne_BankTransfer As New Payment("B1")
+            ''' <summary>
+            ''' billOne(海外送金)
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly BillOne_OverseasRemittance As New Payment("B2")
+            ''' <summary>
+            ''' billOne(口座振替)
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly BillOne_DirectDebit As New Payment("B3")
+            ''' <summary>
+            ''' billOne(手形下落)
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly BillOne_BillsPayable As New Payment("B4")
+            ''' <summary>
+            ''' billOne(振替払込)
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly BillOne_PaymentSlip As New Payment("B5")
+            ''' <summary>
+            ''' billOne(デビットカード)
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly BillOne_DebitCard As New Payment("B6")
+            ''' <summary>
+            ''' billOne(電子手形)
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly BillOne_BillsElectronic As New Payment("B7")
+            ''' <summary>
+            ''' billOne(その他)
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly BillOne_Other As New Payment("B8")
+#End Region
+#Region "スマ請求"
+
+            ''' <summary>
+            ''' 売掛
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly Seikyu_Receivable As New Payment("C01")
+            ''' <summary>
+            ''' 預り源泉
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly Seikyu_WithholdTax1 As New Payment("C02")
+            ''' <summary>
+            ''' 現金（集金）
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly Seikyu_CashPickup As New Payment("C21")
+            ''' <summary>
+            ''' 振込入金
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly Seikyu_Transfer As New Payment("C22")
+            ''' <summary>
+            ''' 手形入金
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly Seikyu_BillsReceivable As New Payment("C23")
+            ''' <summary>
+            ''' 手数料
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly Seikyu_Fees As New Payment("C24")
+            ''' <summary>
+            ''' 買掛相殺
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly Seikyu_PayableOffset As New Payment("C25")
+            ''' <summary>
+            ''' その他相殺
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly Seikyu_OtherOffset As New Payment("C26")
+            ''' <summary>
+            ''' その他過入
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly Seikyu_Overpayment As New Payment("C27")
+            ''' <summary>
+            ''' 外税源泉
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly Seikyu_WithholdTax2 As New Payment("C28")
+#End Region
+            ''' <summary>
+            ''' その他（改人に手で入力された場合になる可能性があり）
+            ''' </summary>
+            ''' <remarks></remarks>
+            Public Shared ReadOnly Other As New Payment(" ")
+            ''' <summary>
+            ''' Private, so the declared fields are the full set; Other uses a single space as its
+            ''' code, so FromString(" ") returns Other.
+            ''' </summary>
+            Private Sub New(ByVal value As String)
+                MyBase.New(value)
+            End Sub
+        End Class
+
+    End Class
+
+
+    ''' <summary>
+    ''' Values based on string values like enum without numeric values. 
+    ''' </summary>
+    ''' <typeparam name="T">The inheriting class.</typeparam>
+    ''' <remarks></remarks>
+    Public MustInherit Class StringConstBaseType(Of T As StringConstBaseType(Of T))
+        ''' <summary>
+        ''' Set only in the constructor and exposed read-only, so an instance's code never changes
+        ''' after creation.
+        ''' </summary>
+        Private _value As String
+
+        Protected Sub New(ByVal value As String)
+            _value = value
+        End Sub
+
+        ''' <summary>
+        ''' This code drives ToString, Equals, GetHashCode and FromString alike.
+        ''' </summary>
+        Public ReadOnly Property Value() As String
+            Get
+                Return _value
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' Returns the raw code, so string formatting yields e.g. "B1" for
+        ''' Payment.BillOne_BankTransfer.
+        ''' </summary>
+        Public Overrides Function ToString() As String
+            Return Value
+        End Function
+
+        Public Overrides Function Equals(ByVal obj As Object) As Boolean
+            ' Requires the exact same runtime type, so ServiceType "001" and DataClass "001" are
+            ' not equal even though their codes match.
+            If obj Is Nothing OrElse Not Me.GetType() Is obj.GetType() Then
+                Return False
+            End If
+
+            ' Cannot fail here because the runtime types were just checked to be identical.
+            Dim other As StringConstBaseType(Of T) = DirectCast(obj, StringConstBaseType(Of T))
+            ' Compared by code, not by reference, so any two instances of one type carrying the
+            ' same code are equal.
+            Return Me.Value = other.Value
+        End Function
+
+        Public Overrides Function GetHashCode() As Integer
+            ' Hash comes from the code alone, consistent with Equals; Value must not be Nothing or
+            ' this call throws.
+            Return Me.Value.GetHashCode()
+        End Function
+
+        Public Shared Operator =(ByVal left As StringConstBaseType(Of T), ByVal right As StringConstBaseType(Of T)) As Boolean
+            ' Two Nothing operands are equal and a single Nothing operand is unequal, so comparing
+            ' against Nothing never reaches Equals.
+            If (left Is Nothing AndAlso right Is Nothing) Then
+                Return True
+            ElseIf (left Is Nothing) OrElse (right Is Nothing) Then
+                Return False
+            Else
+                ' Delegates to Equals, so the operator also requires matching runtime types.
+                Return left.Equals(right)
+            End If
+        End Operator
+
+        Public Shared Operator <>(ByVal left As StringConstBaseType(Of T), ByVal right As StringConstBaseType(Of T)) As Boolean
+            ' Defined through = so the Nothing handling is identical for both operators.
+            Return Not (left = right)
+        End Operator
+
+        ''' <summary>
+        ''' Returns the declared instance whose code matches, or Nothing when none does; e.g.
+        ''' Payment.FromString("C27") gives Seikyu_Overpayment and FromString("X9") gives Nothing.
+        ''' </summary>
+        Public Shared Function FromString(ByVal value As String) As T
+            Dim all = GetAllValues(Of T)()
+            ' Linear scan over a freshly reflected list on every call; if two fields shared a
+            ' code, the result would depend on reflection field order, which .NET does not
+            ' guarantee.
+            Return all.FirstOrDefault(Function(x) x.Value = value)
+        End Function
+
+        Private Shared Function GetAllValues(Of T2 As StringConstBaseType(Of T2))() As IEnumerable(Of T2)
+            Dim type As Type = GetType(T2)
+            ' Only public shared fields declared on T2 itself are returned; without
+            ' FlattenHierarchy, shared fields of base classes are left out.
+            Dim fields As System.Reflection.FieldInfo() = type.GetFields(System.Reflection.BindingFlags.Static Or System.Reflection.BindingFlags.Public)
+            Dim list As New List(Of T2)()
+            For Each field As System.Reflection.FieldInfo In fields
+                ' Skips public shared fields of other types, keeping only those that hold a T2 or
+                ' a subclass of it.
+                If type.IsAssignableFrom(field.FieldType) Then
+                    ' Reads a shared field with a Nothing target; this also runs T2's shared
+                    ' initializers if they have not run yet.
+                    Dim val As T2 = field.GetValue(Nothing)
+                    ' Nothing entries are dropped so the FromString lambda never reads Value on
+                    ' Nothing.
+                    If Not (val Is Nothing) Then
+                        list.Add(val)
+                    End If
+                End If
+            Next
+            ' A new list is built on every call; nothing is cached.
+            Return list
+        End Function
+    End Class
+
+    ''' <summary>
+    ''' Numbered 0 to 5 without gaps; a default BasicCheckType is GokeiZandaka.
+    ''' </summary>
+    Public Enum BasicCheckType As Integer
+        GokeiZandaka = 0
+        NikiHikakuShisanDogetsu = 1
+        NikiHikakuShisanKimatsu = 2
+        KamokuZandaka = 3
+        YosanhiRengetsu = 4
+        YojitsuHikaku = 5
+    End Enum
+
+    ''' <summary>
+    ''' All (3) equals Bumon Or Project (1 Or 2) numerically, but the enum carries no Flags
+    ''' attribute.
+    ''' </summary>
+    Public Enum BumonGuideType As Integer
+        None = 0
+        Bumon = 1
+        Project = 2
+        All = 3
+    End Enum
+
+    ''' <summary>
+    ''' NoneCategory is -1, so the default value 0 of a Category variable is ShisanHyo, not "none".
+    ''' </summary>
+    Public Enum Category As Integer
+        NoneCategory = -1
+        ShisanHyo = 0
+        Keieibunseki = 1
+        Kanrishiryo = 2
+        Furikaedenpyo = 3
+    End Enum
+
+    ''' <summary>
+    ''' NoneColor is 9, leaving a gap after GrayScale; a default CategoryColor is Green (0).
+    ''' </summary>
+    Public Enum CategoryColor As Integer
+        Green = 0
+        Blue = 1
+        Orange = 2
+        GrayScale = 3
+        NoneColor = 9
+    End Enum
+
+    ''' <summary>
+    ''' All (8) and NoColor (9) sit apart from the colour values 0 to 3, so a range check of 0 to 3
+    ''' covers only real colours.
+    ''' </summary>
+    Public Enum ClipNoteColorType As Integer
+        White = 0
+        Red = 1
+        Yellow = 2
+        Blue = 3
+        All = 8
+        NoColor = 9
+    End Enum
+
+    ''' <summary>
+    ''' Shares its name with Invoice.ColorPattern; qualify references so the nested enum is not
+    ''' confused with this one.
+    ''' </summary>
+    Public Enum ColorPattern As Integer
+        KazeiKbnBackColor_40 = 14745599
+        KazeiKbnBackColor_50 = 16777116
+        KazeiKbnBackColor_60 = 16758465
+        KansetsuhiWarning_Pattern0 = 14471935
+        KansetsuhiWarning_Pattern1 = 14214392
+        KansetsuhiWarning_Pattern2 = 11258560
+    End Enum
+
+    ''' <summary>
+    ''' Values jump from 7 to 80, 90 and 99, so do not treat the range as contiguous when looping or
+    ''' validating.
+    ''' </summary>
+    Public Enum FintechStaticStatus As Integer
+        None = 0
+        Imported = 1
+        UnableAnalyze = 2
+        DuplicateCheck = 3
+        NeedDuplicateCheck = 4
+        OverWriteCheck = 5
+        CancelDelete = 6
+        CancelNoSlip = 7
+        UserAdd = 80
+        ImportCompleted = 90
+        ImportError = 99
+    End Enum
+
+    ''' <summary>
+    ''' Comma-separated code lists without spaces; splitting on commas gives 8 codes for Ver27_0 and
+    ''' 9 for Ver27_2. Match whole tokens, since a substring test for "6" would also hit "16".
+    ''' </summary>
+    Public Structure InvalidKazeiKbnFillter
+        Public Const Ver27_0 As String = "16,26,46,47,56,57,66,67"
+        Public Const Ver27_2 As String = "42,43,44,52,53,54,62,63,64"
+    End Structure
+
+    Public Enum KeyPress As Integer
+        Plus = 0
+        Minus = 1
+    End Enum
+
+    ''' <summary>
+    ''' TokiMiman is 9, not 2, so the values do not form a contiguous range.
+    ''' </summary>
+    Public Enum KiKbn As Integer
+        Yokuki = 0
+        Toki = 1
+        TokiMiman = 9
+    End Enum
+
+    ''' <summary>
+    ''' Numbered 0 to 15 without gaps; append new members at the end so existing numbers stay
+    ''' unchanged.
+    ''' </summary>
+    Public Enum UpdateMaster As Integer
+        BasicInfo = 0
+        KanjoKamoku = 1
+        HojoKamoku = 2
+        Bumon = 3
+        TekiyoRenso = 4
+        TekiyoKey = 5
+        TekiyoCode = 6
+        TekiyoRensoKey = 7
+        TekiyoRensoCode = 8
+        TekiyoKeyCode = 9
+        TekiyoRensoKeyCode = 10
+        ShiwakeJisho = 11
+        KazeiKbn = 12
+        KakuninMark = 13
+        KakuteiTsuki = 14
+        Shiwake = 15
+    End Enum
+
+End Class

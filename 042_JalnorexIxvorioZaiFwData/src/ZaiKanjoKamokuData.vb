@@ -1,0 +1,3 @@
+Partial Class ZaiKanjoKamokuData
+
+End Class

@@ -1,0 +1,2 @@
+Partial Public Class ZaiMenuBarControlData
+End Class

@@ -1,0 +1,907 @@
+Option Strict Off
+Option Explicit On
+
+Imports Jalnorex.Ixvorio.Framework.Library
+
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("ZaiShiwakeDataExportPatternMeisaiUserData"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
+Partial Public Class ZaiShiwakeDataExportPatternMeisaiUserData
+    Inherits Global.System.Data.DataSet
+    
+    Public Const TypeDataSetId As String = "ZaiShiwakeDataExportPatternMeisaiUserData"
+
+    
+    Private tableM_ZaiShiwakeDataExportPatternMeisaiUser As M_ZaiShiwakeDataExportPatternMeisaiUserDataTable
+    
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+        MyBase.New(info, context, false)
+        If (Me.IsBinarySerialized(info, context) = true) Then
+            Me.InitVars(false)
+            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
+            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
+            Return
+        End If
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)),String)
+        If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+            If (Not (ds.Tables("M_ZaiShiwakeDataExportPatternMeisaiUser")) Is Nothing) Then
+                MyBase.Tables.Add(New M_ZaiShiwakeDataExportPatternMeisaiUserDataTable(ds.Tables("M_ZaiShiwakeDataExportPatternMeisaiUser")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+        End If
+        Me.GetSerializationData(info, context)
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property M_ZaiShiwakeDataExportPatternMeisaiUser() As M_ZaiShiwakeDataExportPatternMeisaiUserDataTable
+        Get
+            Return Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.BrowsableAttribute(true),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
+    Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+        Get
+            Return Me._schemaSerializationMode
+        End Get
+        Set
+            Me._schemaSerializationMode = value
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+        Get
+            Return MyBase.Tables
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+        Get
+            Return MyBase.Relations
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Sub InitializeDerivedDataSet()
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As ZaiShiwakeDataExportPatternMeisaiUserData = CType(MyBase.Clone,ZaiShiwakeDataExportPatternMeisaiUserData)
+        cln.InitVars
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeTables() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeRelations() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
+        If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Me.Reset
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXml(reader)
+            If (Not (ds.Tables("M_ZaiShiwakeDataExportPatternMeisaiUser")) Is Nothing) Then
+                MyBase.Tables.Add(New M_ZaiShiwakeDataExportPatternMeisaiUserDataTable(ds.Tables("M_ZaiShiwakeDataExportPatternMeisaiUser")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXml(reader)
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser = CType(MyBase.Tables("M_ZaiShiwakeDataExportPatternMeisaiUser"),M_ZaiShiwakeDataExportPatternMeisaiUserDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser) Is Nothing) Then
+                Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.InitVars
+            End If
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub InitClass()
+        Me.DataSetName = ZaiShiwakeDataExportPatternMeisaiUserData.TypeDataSetId
+        Me.Prefix = ""
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser = New M_ZaiShiwakeDataExportPatternMeisaiUserDataTable()
+        MyBase.Tables.Add(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser)
+        Me.CaseSensitive = true
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeM_ZaiShiwakeDataExportPatternMeisaiUser() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim ds As ZaiShiwakeDataExportPatternMeisaiUserData = New ZaiShiwakeDataExportPatternMeisaiUserData()
+        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+        Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+        any.Namespace = ds.Namespace
+        sequence.Items.Add(any)
+        type.Particle = sequence
+        Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+        If xs.Contains(dsSchema.TargetNamespace) Then
+            Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Try 
+                Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                dsSchema.Write(s1)
+                Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                Do While schemas.MoveNext
+                    schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                    s2.SetLength(0)
+                    schema.Write(s2)
+                    If (s1.Length = s2.Length) Then
+                        s1.Position = 0
+                        s2.Position = 0
+                        
+                        Do While ((s1.Position <> s1.Length)  _
+                                    AndAlso (s1.ReadByte = s2.ReadByte))
+                            
+                            
+                        Loop
+                        If (s1.Position = s1.Length) Then
+                            Return type
+                        End If
+                    End If
+                    
+                Loop
+            Finally
+                If (Not (s1) Is Nothing) Then
+                    s1.Close
+                End If
+                If (Not (s2) Is Nothing) Then
+                    s2.Close
+                End If
+            End Try
+        End If
+        xs.Add(dsSchema)
+        Return type
+    End Function
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub M_ZaiShiwakeDataExportPatternMeisaiUserRowChangeEventHandler(ByVal sender As Object, ByVal e As M_ZaiShiwakeDataExportPatternMeisaiUserRowChangeEvent)
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class M_ZaiShiwakeDataExportPatternMeisaiUserDataTable
+        Inherits Global.System.Data.TypedTableBase(Of M_ZaiShiwakeDataExportPatternMeisaiUserRow)
+        
+        Private columnJimushoID As Global.System.Data.DataColumn
+        
+        Private columnUserID As Global.System.Data.DataColumn
+        
+        Private columnPatternID As Global.System.Data.DataColumn
+        
+        Private columnExportKomokuID As Global.System.Data.DataColumn
+        
+        Private columnDisplayOrder As Global.System.Data.DataColumn
+        
+        Private columnRowVersion As Global.System.Data.DataColumn
+        
+        Private columnLastUpdateUserID As Global.System.Data.DataColumn
+        
+        Private columnLastUpdateTime As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "M_ZaiShiwakeDataExportPatternMeisaiUser"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property JimushoIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnJimushoID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UserIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PatternIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPatternID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ExportKomokuIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExportKomokuID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DisplayOrderColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDisplayOrder
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RowVersionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRowVersion
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LastUpdateUserIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLastUpdateUserID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LastUpdateTimeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLastUpdateTime
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As M_ZaiShiwakeDataExportPatternMeisaiUserRow
+            Get
+                Return CType(Me.Rows(index),M_ZaiShiwakeDataExportPatternMeisaiUserRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event M_ZaiShiwakeDataExportPatternMeisaiUserRowChanging As M_ZaiShiwakeDataExportPatternMeisaiUserRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event M_ZaiShiwakeDataExportPatternMeisaiUserRowChanged As M_ZaiShiwakeDataExportPatternMeisaiUserRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event M_ZaiShiwakeDataExportPatternMeisaiUserRowDeleting As M_ZaiShiwakeDataExportPatternMeisaiUserRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event M_ZaiShiwakeDataExportPatternMeisaiUserRowDeleted As M_ZaiShiwakeDataExportPatternMeisaiUserRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Sub AddM_ZaiShiwakeDataExportPatternMeisaiUserRow(ByVal row As M_ZaiShiwakeDataExportPatternMeisaiUserRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Function AddM_ZaiShiwakeDataExportPatternMeisaiUserRow(ByVal JimushoID As String, ByVal UserID As String, ByVal PatternID As Integer, ByVal ExportKomokuID As Integer, ByVal DisplayOrder As Integer, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiShiwakeDataExportPatternMeisaiUserRow
+            Dim rowM_ZaiShiwakeDataExportPatternMeisaiUserRow As M_ZaiShiwakeDataExportPatternMeisaiUserRow = CType(Me.NewRow,M_ZaiShiwakeDataExportPatternMeisaiUserRow)
+            Dim columnValuesArray() As Object = New Object() {JimushoID, UserID, PatternID, ExportKomokuID, DisplayOrder, RowVersion, LastUpdateUserID, LastUpdateTime}
+            rowM_ZaiShiwakeDataExportPatternMeisaiUserRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowM_ZaiShiwakeDataExportPatternMeisaiUserRow)
+            Return rowM_ZaiShiwakeDataExportPatternMeisaiUserRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByJimushoIDUserIDPatternIDExportKomokuID(ByVal JimushoID As String, ByVal UserID As String, ByVal PatternID As Integer, ByVal ExportKomokuID As Integer) As M_ZaiShiwakeDataExportPatternMeisaiUserRow
+            Return CType(Me.Rows.Find(New Object() {JimushoID, UserID, PatternID, ExportKomokuID}),M_ZaiShiwakeDataExportPatternMeisaiUserRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As M_ZaiShiwakeDataExportPatternMeisaiUserDataTable = CType(MyBase.Clone,M_ZaiShiwakeDataExportPatternMeisaiUserDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New M_ZaiShiwakeDataExportPatternMeisaiUserDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnJimushoID = MyBase.Columns("JimushoID")
+            Me.columnUserID = MyBase.Columns("UserID")
+            Me.columnPatternID = MyBase.Columns("PatternID")
+            Me.columnExportKomokuID = MyBase.Columns("ExportKomokuID")
+            Me.columnDisplayOrder = MyBase.Columns("DisplayOrder")
+            Me.columnRowVersion = MyBase.Columns("RowVersion")
+            Me.columnLastUpdateUserID = MyBase.Columns("LastUpdateUserID")
+            Me.columnLastUpdateTime = MyBase.Columns("LastUpdateTime")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnJimushoID = New Global.System.Data.DataColumn("JimushoID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnJimushoID)
+            Me.columnUserID = New Global.System.Data.DataColumn("UserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUserID)
+            Me.columnPatternID = New Global.System.Data.DataColumn("PatternID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPatternID)
+            Me.columnExportKomokuID = New Global.System.Data.DataColumn("ExportKomokuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExportKomokuID)
+            Me.columnDisplayOrder = New Global.System.Data.DataColumn("DisplayOrder", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDisplayOrder)
+            Me.columnRowVersion = New Global.System.Data.DataColumn("RowVersion", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRowVersion)
+            Me.columnLastUpdateUserID = New Global.System.Data.DataColumn("LastUpdateUserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLastUpdateUserID)
+            Me.columnLastUpdateTime = New Global.System.Data.DataColumn("LastUpdateTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLastUpdateTime)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnJimushoID, Me.columnUserID, Me.columnPatternID, Me.columnExportKomokuID}, true))
+            Me.columnJimushoID.AllowDBNull = false
+            Me.columnJimushoID.MaxLength = 10
+            Me.columnUserID.AllowDBNull = false
+            Me.columnUserID.MaxLength = 80
+            Me.columnPatternID.AllowDBNull = false
+            Me.columnExportKomokuID.AllowDBNull = false
+            Me.columnLastUpdateUserID.MaxLength = 80
+            Me.CaseSensitive = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function NewM_ZaiShiwakeDataExportPatternMeisaiUserRow() As M_ZaiShiwakeDataExportPatternMeisaiUserRow
+            Return CType(Me.NewRow,M_ZaiShiwakeDataExportPatternMeisaiUserRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New M_ZaiShiwakeDataExportPatternMeisaiUserRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(M_ZaiShiwakeDataExportPatternMeisaiUserRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.M_ZaiShiwakeDataExportPatternMeisaiUserRowChangedEvent) Is Nothing) Then
+                RaiseEvent M_ZaiShiwakeDataExportPatternMeisaiUserRowChanged(Me, New M_ZaiShiwakeDataExportPatternMeisaiUserRowChangeEvent(CType(e.Row,M_ZaiShiwakeDataExportPatternMeisaiUserRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.M_ZaiShiwakeDataExportPatternMeisaiUserRowChangingEvent) Is Nothing) Then
+                RaiseEvent M_ZaiShiwakeDataExportPatternMeisaiUserRowChanging(Me, New M_ZaiShiwakeDataExportPatternMeisaiUserRowChangeEvent(CType(e.Row,M_ZaiShiwakeDataExportPatternMeisaiUserRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.M_ZaiShiwakeDataExportPatternMeisaiUserRowDeletedEvent) Is Nothing) Then
+                RaiseEvent M_ZaiShiwakeDataExportPatternMeisaiUserRowDeleted(Me, New M_ZaiShiwakeDataExportPatternMeisaiUserRowChangeEvent(CType(e.Row,M_ZaiShiwakeDataExportPatternMeisaiUserRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.M_ZaiShiwakeDataExportPatternMeisaiUserRowDeletingEvent) Is Nothing) Then
+                RaiseEvent M_ZaiShiwakeDataExportPatternMeisaiUserRowDeleting(Me, New M_ZaiShiwakeDataExportPatternMeisaiUserRowChangeEvent(CType(e.Row,M_ZaiShiwakeDataExportPatternMeisaiUserRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub RemoveM_ZaiShiwakeDataExportPatternMeisaiUserRow(ByVal row As M_ZaiShiwakeDataExportPatternMeisaiUserRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As ZaiShiwakeDataExportPatternMeisaiUserData = New ZaiShiwakeDataExportPatternMeisaiUserData()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "M_ZaiShiwakeDataExportPatternMeisaiUserDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class M_ZaiShiwakeDataExportPatternMeisaiUserRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableM_ZaiShiwakeDataExportPatternMeisaiUser As M_ZaiShiwakeDataExportPatternMeisaiUserDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser = CType(Me.Table,M_ZaiShiwakeDataExportPatternMeisaiUserDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NJimushoID() As Object
+            Get
+                Return Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.JimushoIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.JimushoIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property JimushoID() As String
+            Get
+                Return NullReplace.NStr(Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.JimushoIDColumn.ColumnName))
+            End Get
+            Set
+                Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.JimushoIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NUserID() As Object
+            Get
+                Return Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.UserIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.UserIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property UserID() As String
+            Get
+                Return NullReplace.NStr(Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.UserIDColumn.ColumnName))
+            End Get
+            Set
+                Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.UserIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NPatternID() As Object
+            Get
+                Return Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.PatternIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.PatternIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property PatternID() As Integer
+            Get
+                Return NullReplace.NInt(Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.PatternIDColumn.ColumnName))
+            End Get
+            Set
+                Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.PatternIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NExportKomokuID() As Object
+            Get
+                Return Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.ExportKomokuIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.ExportKomokuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property ExportKomokuID() As Integer
+            Get
+                Return NullReplace.NInt(Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.ExportKomokuIDColumn.ColumnName))
+            End Get
+            Set
+                Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.ExportKomokuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NDisplayOrder() As Object
+            Get
+                Return Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.DisplayOrderColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.DisplayOrderColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property DisplayOrder() As Integer
+            Get
+                Try 
+                    Return NullReplace.NInt(Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.DisplayOrderColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShiwakeDataExportPatternMeisaiUser' にある列 'DisplayOrder' の値は"& _ 
+                            " DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.DisplayOrderColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NRowVersion() As Object
+            Get
+                Return Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.RowVersionColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.RowVersionColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property RowVersion() As Byte()
+            Get
+                Try 
+                    Return CType(Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.RowVersionColumn.ColumnName),Byte())
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShiwakeDataExportPatternMeisaiUser' にある列 'RowVersion' の値は"& _ 
+                            " DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.RowVersionColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NLastUpdateUserID() As Object
+            Get
+                Return Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.LastUpdateUserIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.LastUpdateUserIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property LastUpdateUserID() As String
+            Get
+                Try 
+                    Return NullReplace.NStr(Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.LastUpdateUserIDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShiwakeDataExportPatternMeisaiUser' にある列 'LastUpdateUserID' の値"& _ 
+                            "は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.LastUpdateUserIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NLastUpdateTime() As Object
+            Get
+                Return Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.LastUpdateTimeColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.LastUpdateTimeColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property LastUpdateTime() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.LastUpdateTimeColumn.ColumnName),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShiwakeDataExportPatternMeisaiUser' にある列 'LastUpdateTime' の値"& _ 
+                            "は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.LastUpdateTimeColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsDisplayOrderNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.DisplayOrderColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetDisplayOrderNull()
+            Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.DisplayOrderColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsRowVersionNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.RowVersionColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetRowVersionNull()
+            Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.RowVersionColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsLastUpdateUserIDNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.LastUpdateUserIDColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetLastUpdateUserIDNull()
+            Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.LastUpdateUserIDColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsLastUpdateTimeNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.LastUpdateTimeColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetLastUpdateTimeNull()
+            Me(Me.tableM_ZaiShiwakeDataExportPatternMeisaiUser.LastUpdateTimeColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Class M_ZaiShiwakeDataExportPatternMeisaiUserRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As M_ZaiShiwakeDataExportPatternMeisaiUserRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New(ByVal row As M_ZaiShiwakeDataExportPatternMeisaiUserRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Row() As M_ZaiShiwakeDataExportPatternMeisaiUserRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+End Class

@@ -1,0 +1,3 @@
+Partial Public Class ZaiShiwakeKakuteiTsukiData
+
+End Class

@@ -1,0 +1,29 @@
+Imports Jalnorex.Ixvorio.Framework.UI.ServiceGateway
+
+Imports FC = Jalnorex.Ixvorio.Framework.Data.UserContextData
+Imports DC = Jalnorex.Ixvorio.Zai.Ms.Data.ZaiMsKanjoKamokuResultData
+Imports Genponinfo = Jalnorex.Ixvorio.Zai.Fw.Data.ZaiKanjoKamokuGenponData
+
+''' <summary>
+''' ZaiMsKanjoKamokuBusinessLogicGWクラス
+''' </summary>
+Public Class ZaiMsKanjoKamokuBusinessLogicGW
+
+    Inherits ServiceGatewayBase
+
+    Public Function GetData(ByVal userContext As FC) As DC
+        ' The result is cast to DC, and a result of another type throws InvalidCastException.
+        Return CType(Me.Invoke(userContext, "GetData"), DC)
+
+    End Function
+    Public Sub SetData(ByVal userContext As FC, ByVal resultData As DC)
+        ' resultData is the only argument. Whatever Invoke returns is discarded.
+        Me.Invoke(userContext, "SetData", resultData)
+
+    End Sub
+    Public Function GetKanjoKamokuGenponData(ByVal userContext As FC, ByVal basicInfo As Fw.Data.ZaiBasicInfoData) As Genponinfo
+        ' basicInfo is the only argument. The result is cast to Genponinfo, not to this
+        ' gateway's DC.
+        Return CType(Me.Invoke(userContext, "GetKanjoKamokuGenponData", basicInfo), Genponinfo)
+    End Function
+End Class

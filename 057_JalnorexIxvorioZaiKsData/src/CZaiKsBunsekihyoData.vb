@@ -1,0 +1,4 @@
+Imports Jalnorex.Ixvorio.Framework.Library
+
+Partial Public Class CZaiKsBunsekihyoData
+End Class

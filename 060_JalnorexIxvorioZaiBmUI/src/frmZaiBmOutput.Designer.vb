@@ -1,0 +1,200 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmZaiBmOutput
+   Inherits Jalnorex.Ixvorio.Zai.Fw.Report.frmZaiFwPrintShijiBase
+
+    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Windows フォーム デザイナーで必要です。
+    Private components As System.ComponentModel.IContainer
+
+    'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
+    'Windows フォーム デザイナーを使用して変更できます。  
+    'コード エディターを使って変更しないでください。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.pnlOutputShurui.SuspendLayout()
+        Me.pnlPrintShurui.SuspendLayout()
+        CType(Me.JalnorexGroupBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.pnlDuplex.SuspendLayout()
+        Me.JalnorexPanel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'JalnorexFixGuide1
+        '
+        Me.JalnorexFixGuide1.DockPadding.All = 1
+        Me.JalnorexFixGuide1.FixGuideString = ""
+        Me.JalnorexFixGuide1.Location = New System.Drawing.Point(0, 560)
+        Me.JalnorexFixGuide1.Name = "JalnorexFixGuide1"
+        Me.JalnorexFixGuide1.Size = New System.Drawing.Size(1016, 75)
+        Me.JalnorexFixGuide1.TabIndex = 11
+        Me.JalnorexFixGuide1.TabStop = False
+        Me.JalnorexFixGuide1.UseConfirmArea = False
+        '
+        'optPreview
+        '
+        Me.optPreview.Name = "optPreview"
+        '
+        'optExcel
+        '
+        Me.optExcel.Name = "optExcel"
+        '
+        'optDirectPrint
+        '
+        Me.optDirectPrint.Checked = False
+        Me.optDirectPrint.Name = "optDirectPrint"
+        Me.optDirectPrint.TabStop = False
+        '
+        'optDirectPrintA3
+        '
+        Me.optDirectPrintA3.Name = "optDirectPrintA3"
+        '
+        'JalnorexPanel2
+        '
+        Me.JalnorexPanel2.Name = "JalnorexPanel2"
+        Me.JalnorexPanel2.Size = New System.Drawing.Size(524, 144)
+        '
+        'btnAllClear
+        '
+        Me.btnAllClear.Name = "btnAllClear"
+        '
+        'optFormPrint
+        '
+        Me.optFormPrint.Checked = True
+        Me.optFormPrint.Name = "optFormPrint"
+        Me.optFormPrint.TabStop = True
+        '
+        'optPrintOut
+        '
+        Me.optPrintOut.Name = "optPrintOut"
+        '
+        'optPdf
+        '
+        Me.optPdf.Name = "optPdf"
+        '
+        'pnlOutputShurui
+        '
+        Me.pnlOutputShurui.Name = "pnlOutputShurui"
+        Me.pnlOutputShurui.TabIndex = 0
+        '
+        'pnlPrintShurui
+        '
+        Me.pnlPrintShurui.Location = New System.Drawing.Point(5, 496)
+        Me.pnlPrintShurui.Name = "pnlPrintShurui"
+        Me.pnlPrintShurui.Visible = False
+        '
+        'optSimplex
+        '
+        Me.optSimplex.Name = "optSimplex"
+        '
+        'JalnorexGroupBox1
+        '
+        Me.JalnorexGroupBox1.Name = "JalnorexGroupBox1"
+        '
+        'lblPrint
+        '
+        Me.lblPrint.Name = "lblPrint"
+        '
+        'lblOutput
+        '
+        Me.lblOutput.Name = "lblOutput"
+        '
+        'lblDuplex
+        '
+        Me.lblDuplex.Name = "lblDuplex"
+        '
+        'optManualDuplex
+        '
+        Me.optManualDuplex.Name = "optManualDuplex"
+        '
+        'btnAllSelect
+        '
+        Me.btnAllSelect.Name = "btnAllSelect"
+        '
+        'pnlDuplex
+        '
+        Me.pnlDuplex.Location = New System.Drawing.Point(5, 528)
+        Me.pnlDuplex.Name = "pnlDuplex"
+        Me.pnlDuplex.Visible = False
+        '
+        'lblMultiPage
+        '
+        Me.lblMultiPage.Name = "lblMultiPage"
+        '
+        'uclFunction
+        '
+        Me.uclFunction.Name = "uclFunction"
+        Me.uclFunction.SF12KeyText = "全終了"
+        '
+        'optSinglePage
+        '
+        Me.optSinglePage.Name = "optSinglePage"
+        '
+        'JalnorexPanel1
+        '
+        Me.JalnorexPanel1.Location = New System.Drawing.Point(5, 176)
+        Me.JalnorexPanel1.Name = "JalnorexPanel1"
+        Me.JalnorexPanel1.TabIndex = 1
+        '
+        'uclHeader
+        '
+        Me.uclHeader.IsDisplayBtnTodokede = True
+        Me.uclHeader.Name = "uclHeader"
+        '
+        'lblDuplexColon
+        '
+        Me.lblDuplexColon.Name = "lblDuplexColon"
+        '
+        'lblMultiPageColon
+        '
+        Me.lblMultiPageColon.Name = "lblMultiPageColon"
+        '
+        'lblPrintColon
+        '
+        Me.lblPrintColon.Name = "lblPrintColon"
+        '
+        'lblOutputColon
+        '
+        Me.lblOutputColon.Name = "lblOutputColon"
+        '
+        'optAutoDuplex
+        '
+        Me.optAutoDuplex.Name = "optAutoDuplex"
+        '
+        'optMultiPage
+        '
+        Me.optMultiPage.Name = "optMultiPage"
+        '
+        'JalnorexStatusBar1
+        '
+        Me.JalnorexStatusBar1.Name = "JalnorexStatusBar1"
+        '
+        'frmZaiBmOutput
+        '
+        Me.AutoScaleBaseSize = New System.Drawing.Size(8, 15)
+        Me.ClientSize = New System.Drawing.Size(1016, 696)
+        Me.Etc1Caption = "部数"
+        Me.Etc1Visible = True
+        Me.GroupCode = New String() {"ZaiTest3"}
+        Me.HikaeVisible = False
+        Me.JimushoHikaeVisible = False
+        Me.JumenVisible = False
+        Me.Name = "frmZaiBmOutput"
+        Me.TeishutsuVisible = False
+        Me.Text = "部門一覧表出力"
+        Me.pnlOutputShurui.ResumeLayout(False)
+        Me.pnlPrintShurui.ResumeLayout(False)
+        CType(Me.JalnorexGroupBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.pnlDuplex.ResumeLayout(False)
+        Me.JalnorexPanel1.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class frmZaiFtSmartSeikyuDataImport
+    Inherits frmZaiFtSharedImport
+
+End Class

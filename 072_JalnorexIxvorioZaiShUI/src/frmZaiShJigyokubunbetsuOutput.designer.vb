@@ -1,0 +1,300 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmZaiShJigyokubunbetsuOutput
+    Inherits Jalnorex.Ixvorio.Zai.Fw.Report.frmZaiFwPrintShijiBase
+
+    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Windows フォーム デザイナーで必要です。
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents pnlOutputKbn As Framework.UI.JalnorexPanel
+    Friend WithEvents uclOutputKbn As Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents pnlOutputMonth As Framework.UI.JalnorexPanel
+    Friend WithEvents uclToOutputMonth As Fw.UI.ZaiFwTsukiAppointTextEditor
+    Friend WithEvents uclFromOutputMonth As Fw.UI.ZaiFwTsukiAppointTextEditor
+    Friend WithEvents lblToOutputMonth As Framework.UI.JalnorexLabel
+    Friend WithEvents lblFromTo As Framework.UI.JalnorexLabel
+    Friend WithEvents lblFromOutputMonth As Framework.UI.JalnorexLabel
+    Friend WithEvents uclOutputMonth As Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents pnlKessanShiwake As Framework.UI.JalnorexPanel
+    Friend WithEvents uclKessanShiwake As Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents optOutputKbn0 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optOutputKbn1 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optKessanShiwake1 As Framework.UI.JalnorexRadioButton
+    Friend WithEvents optKessanShiwake0 As Framework.UI.JalnorexRadioButton
+
+    'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
+    'Windows フォーム デザイナーを使用して変更できます。  
+    'コード エディターを使って変更しないでください。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.pnlOutputKbn = New Jalnorex.Ixvorio.Framework.UI.JalnorexPanel()
+        Me.uclOutputKbn = New Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwEqualLayoutWithColon()
+        Me.optOutputKbn0 = New Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton()
+        Me.optOutputKbn1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton()
+        Me.pnlOutputMonth = New Jalnorex.Ixvorio.Framework.UI.JalnorexPanel()
+        Me.uclToOutputMonth = New Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor()
+        Me.uclFromOutputMonth = New Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor()
+        Me.lblToOutputMonth = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
+        Me.lblFromTo = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
+        Me.lblFromOutputMonth = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
+        Me.uclOutputMonth = New Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwEqualLayoutWithColon()
+        Me.pnlKessanShiwake = New Jalnorex.Ixvorio.Framework.UI.JalnorexPanel()
+        Me.optKessanShiwake1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton()
+        Me.optKessanShiwake0 = New Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton()
+        Me.uclKessanShiwake = New Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwEqualLayoutWithColon()
+        Me.pnlOutputShurui.SuspendLayout()
+        Me.pnlPrintShurui.SuspendLayout()
+        CType(Me.JalnorexGroupBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.pnlDuplex.SuspendLayout()
+        Me.JalnorexPanel1.SuspendLayout()
+        Me.pnlOutputKbn.SuspendLayout()
+        Me.pnlOutputMonth.SuspendLayout()
+        Me.pnlKessanShiwake.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'JalnorexPanel2
+        '
+        Me.JalnorexPanel2.Size = New System.Drawing.Size(524, 64)
+        Me.JalnorexPanel2.TabIndex = 6
+        '
+        'optDirectPrint
+        '
+        Me.optDirectPrint.Checked = False
+        Me.optDirectPrint.TabStop = False
+        '
+        'optFormPrint
+        '
+        Me.optFormPrint.Checked = True
+        Me.optFormPrint.TabStop = True
+        '
+        'pnlPrintShurui
+        '
+        Me.pnlPrintShurui.Location = New System.Drawing.Point(5, 491)
+        Me.pnlPrintShurui.Visible = False
+        '
+        'optMultiPage
+        '
+        Me.optMultiPage.Enabled = True
+        '
+        'pnlDuplex
+        '
+        Me.pnlDuplex.Location = New System.Drawing.Point(5, 525)
+        Me.pnlDuplex.Visible = False
+        '
+        'JalnorexPanel1
+        '
+        Me.JalnorexPanel1.Location = New System.Drawing.Point(5, 176)
+        Me.JalnorexPanel1.TabIndex = 2
+        '
+        'optSinglePage
+        '
+        Me.optSinglePage.Enabled = True
+        '
+        'uclFunction
+        '
+        Me.uclFunction.SF12KeyText = "全終了"
+        '
+        'uclHeader
+        '
+        Me.uclHeader.IsDisplayBtnTodokede = True
+        '
+        'pnlOutputKbn
+        '
+        Me.pnlOutputKbn.Controls.Add(Me.uclOutputKbn)
+        Me.pnlOutputKbn.Controls.Add(Me.optOutputKbn0)
+        Me.pnlOutputKbn.Controls.Add(Me.optOutputKbn1)
+        Me.pnlOutputKbn.Location = New System.Drawing.Point(5, 210)
+        Me.pnlOutputKbn.Name = "pnlOutputKbn"
+        Me.pnlOutputKbn.Size = New System.Drawing.Size(480, 28)
+        Me.pnlOutputKbn.TabIndex = 3
+        '
+        'uclOutputKbn
+        '
+        Me.uclOutputKbn.Location = New System.Drawing.Point(4, 3)
+        Me.uclOutputKbn.Name = "uclOutputKbn"
+        Me.uclOutputKbn.Size = New System.Drawing.Size(125, 24)
+        Me.uclOutputKbn.TabIndex = 0
+        Me.uclOutputKbn.TabStop = False
+        Me.uclOutputKbn.Text = "出力区分"
+        '
+        'optOutputKbn0
+        '
+        Me.optOutputKbn0.Checked = True
+        Me.optOutputKbn0.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.optOutputKbn0.Location = New System.Drawing.Point(132, 3)
+        Me.optOutputKbn0.Name = "optOutputKbn0"
+        Me.optOutputKbn0.Size = New System.Drawing.Size(58, 24)
+        Me.optOutputKbn0.TabIndex = 0
+        Me.optOutputKbn0.TabStop = True
+        Me.optOutputKbn0.Text = "当期"
+        '
+        'optOutputKbn1
+        '
+        Me.optOutputKbn1.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.optOutputKbn1.Location = New System.Drawing.Point(216, 3)
+        Me.optOutputKbn1.Name = "optOutputKbn1"
+        Me.optOutputKbn1.Size = New System.Drawing.Size(55, 24)
+        Me.optOutputKbn1.TabIndex = 1
+        Me.optOutputKbn1.Text = "翌期"
+        '
+        'pnlOutputMonth
+        '
+        Me.pnlOutputMonth.Controls.Add(Me.uclToOutputMonth)
+        Me.pnlOutputMonth.Controls.Add(Me.uclFromOutputMonth)
+        Me.pnlOutputMonth.Controls.Add(Me.lblToOutputMonth)
+        Me.pnlOutputMonth.Controls.Add(Me.lblFromTo)
+        Me.pnlOutputMonth.Controls.Add(Me.lblFromOutputMonth)
+        Me.pnlOutputMonth.Controls.Add(Me.uclOutputMonth)
+        Me.pnlOutputMonth.Location = New System.Drawing.Point(5, 244)
+        Me.pnlOutputMonth.Name = "pnlOutputMonth"
+        Me.pnlOutputMonth.Size = New System.Drawing.Size(480, 28)
+        Me.pnlOutputMonth.TabIndex = 4
+        '
+        'uclToOutputMonth
+        '
+        Me.uclToOutputMonth.GuideData = Nothing
+        Me.uclToOutputMonth.Location = New System.Drawing.Point(216, 4)
+        Me.uclToOutputMonth.Modified = False
+        Me.uclToOutputMonth.Name = "uclToOutputMonth"
+        Me.uclToOutputMonth.ShiwakeStartCheck = True
+        Me.uclToOutputMonth.Size = New System.Drawing.Size(24, 20)
+        Me.uclToOutputMonth.TabIndex = 1
+        Me.uclToOutputMonth.Value = Nothing
+        '
+        'uclFromOutputMonth
+        '
+        Me.uclFromOutputMonth.GuideData = Nothing
+        Me.uclFromOutputMonth.Location = New System.Drawing.Point(132, 4)
+        Me.uclFromOutputMonth.Modified = False
+        Me.uclFromOutputMonth.Name = "uclFromOutputMonth"
+        Me.uclFromOutputMonth.ShiwakeStartCheck = True
+        Me.uclFromOutputMonth.Size = New System.Drawing.Size(24, 20)
+        Me.uclFromOutputMonth.TabIndex = 0
+        Me.uclFromOutputMonth.Value = Nothing
+        '
+        'lblToOutputMonth
+        '
+        Me.lblToOutputMonth.Location = New System.Drawing.Point(246, 6)
+        Me.lblToOutputMonth.Name = "lblToOutputMonth"
+        Me.lblToOutputMonth.Size = New System.Drawing.Size(24, 14)
+        Me.lblToOutputMonth.TabIndex = 5
+        Me.lblToOutputMonth.Text = "月"
+        '
+        'lblFromTo
+        '
+        Me.lblFromTo.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblFromTo.Location = New System.Drawing.Point(187, 6)
+        Me.lblFromTo.Name = "lblFromTo"
+        Me.lblFromTo.Size = New System.Drawing.Size(24, 20)
+        Me.lblFromTo.TabIndex = 3
+        Me.lblFromTo.Text = "～"
+        '
+        'lblFromOutputMonth
+        '
+        Me.lblFromOutputMonth.Location = New System.Drawing.Point(162, 6)
+        Me.lblFromOutputMonth.Name = "lblFromOutputMonth"
+        Me.lblFromOutputMonth.Size = New System.Drawing.Size(24, 16)
+        Me.lblFromOutputMonth.TabIndex = 2
+        Me.lblFromOutputMonth.Text = "月"
+        '
+        'uclOutputMonth
+        '
+        Me.uclOutputMonth.Location = New System.Drawing.Point(4, 3)
+        Me.uclOutputMonth.Name = "uclOutputMonth"
+        Me.uclOutputMonth.Size = New System.Drawing.Size(125, 24)
+        Me.uclOutputMonth.TabIndex = 0
+        Me.uclOutputMonth.TabStop = False
+        Me.uclOutputMonth.Text = "出力月"
+        '
+        'pnlKessanShiwake
+        '
+        Me.pnlKessanShiwake.Controls.Add(Me.optKessanShiwake1)
+        Me.pnlKessanShiwake.Controls.Add(Me.optKessanShiwake0)
+        Me.pnlKessanShiwake.Controls.Add(Me.uclKessanShiwake)
+        Me.pnlKessanShiwake.Location = New System.Drawing.Point(5, 278)
+        Me.pnlKessanShiwake.Name = "pnlKessanShiwake"
+        Me.pnlKessanShiwake.Size = New System.Drawing.Size(480, 28)
+        Me.pnlKessanShiwake.TabIndex = 5
+        '
+        'optKessanShiwake1
+        '
+        Me.optKessanShiwake1.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.optKessanShiwake1.Location = New System.Drawing.Point(216, 3)
+        Me.optKessanShiwake1.Name = "optKessanShiwake1"
+        Me.optKessanShiwake1.Size = New System.Drawing.Size(88, 24)
+        Me.optKessanShiwake1.TabIndex = 1
+        Me.optKessanShiwake1.Text = "含まない"
+        '
+        'optKessanShiwake0
+        '
+        Me.optKessanShiwake0.Checked = True
+        Me.optKessanShiwake0.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.optKessanShiwake0.Location = New System.Drawing.Point(132, 3)
+        Me.optKessanShiwake0.Name = "optKessanShiwake0"
+        Me.optKessanShiwake0.Size = New System.Drawing.Size(64, 24)
+        Me.optKessanShiwake0.TabIndex = 0
+        Me.optKessanShiwake0.TabStop = True
+        Me.optKessanShiwake0.Text = "含む"
+        '
+        'uclKessanShiwake
+        '
+        Me.uclKessanShiwake.Location = New System.Drawing.Point(4, 3)
+        Me.uclKessanShiwake.Name = "uclKessanShiwake"
+        Me.uclKessanShiwake.Size = New System.Drawing.Size(125, 24)
+        Me.uclKessanShiwake.TabIndex = 0
+        Me.uclKessanShiwake.TabStop = False
+        Me.uclKessanShiwake.Text = "決算仕訳"
+        '
+        'frmZaiShJigyokubunbetsuOutput
+        '
+        Me.AutoScaleBaseSize = New System.Drawing.Size(8, 15)
+        Me.ClientSize = New System.Drawing.Size(1016, 696)
+        Me.Controls.Add(Me.pnlKessanShiwake)
+        Me.Controls.Add(Me.pnlOutputMonth)
+        Me.Controls.Add(Me.pnlOutputKbn)
+        Me.Etc1Caption = "部数"
+        Me.Etc1Visible = True
+        Me.GroupCode = New String() {"ShJigyokubunbetsu"}
+        Me.HikaeVisible = False
+        Me.JimushoHikaeVisible = False
+        Me.JumenVisible = False
+        Me.Name = "frmZaiShJigyokubunbetsuOutput"
+        Me.OutputOrderDirection = Jalnorex.Ixvorio.Framework.Report.Engine.frmFwkPrintShijiBase.Direction.Horizontal
+        Me.TeishutsuVisible = False
+        Me.Text = "事業区分別消費税内訳表出力"
+        Me.Controls.SetChildIndex(Me.JalnorexPanel1, 0)
+        Me.Controls.SetChildIndex(Me.btnAllClear, 0)
+        Me.Controls.SetChildIndex(Me.pnlDuplex, 0)
+        Me.Controls.SetChildIndex(Me.pnlOutputShurui, 0)
+        Me.Controls.SetChildIndex(Me.JalnorexGroupBox1, 0)
+        Me.Controls.SetChildIndex(Me.pnlPrintShurui, 0)
+        Me.Controls.SetChildIndex(Me.JalnorexPanel2, 0)
+        Me.Controls.SetChildIndex(Me.uclHeader, 0)
+        Me.Controls.SetChildIndex(Me.btnAllSelect, 0)
+        Me.Controls.SetChildIndex(Me.JalnorexStatusBar1, 0)
+        Me.Controls.SetChildIndex(Me.uclFunction, 0)
+        Me.Controls.SetChildIndex(Me.JalnorexFixGuide1, 0)
+        Me.Controls.SetChildIndex(Me.pnlOutputKbn, 0)
+        Me.Controls.SetChildIndex(Me.pnlOutputMonth, 0)
+        Me.Controls.SetChildIndex(Me.pnlKessanShiwake, 0)
+        Me.pnlOutputShurui.ResumeLayout(False)
+        Me.pnlPrintShurui.ResumeLayout(False)
+        CType(Me.JalnorexGroupBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.pnlDuplex.ResumeLayout(False)
+        Me.JalnorexPanel1.ResumeLayout(False)
+        Me.pnlOutputKbn.ResumeLayout(False)
+        Me.pnlOutputMonth.ResumeLayout(False)
+        Me.pnlKessanShiwake.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class

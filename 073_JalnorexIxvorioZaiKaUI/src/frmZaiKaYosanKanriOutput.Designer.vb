@@ -1,0 +1,263 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmZaiKaYosanKanriOutput
+    Inherits Jalnorex.Ixvorio.Zai.Fw.Report.frmZaiFwPrintShijiBase
+
+    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+
+    'Windows フォーム デザイナーで必要です。
+    Private components As System.ComponentModel.IContainer
+
+    'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
+    'Windows フォーム デザイナーを使用して変更できます。
+    'コード エディターを使って変更しないでください。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim Appearance1 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance2 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance3 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Dim Appearance4 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
+        Me.pnlOutputMonth = New Jalnorex.Ixvorio.Framework.UI.JalnorexPanel()
+        Me.lblToOutputMonth = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
+        Me.lblFromToOutputMonth = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
+        Me.lblFromOutputMonth = New Jalnorex.Ixvorio.Framework.UI.JalnorexLabel()
+        Me.uclToOutputMonth = New Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor()
+        Me.uclFromOutputMonth = New Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor()
+        Me.uclOutputMonth = New Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwEqualLayoutWithColon()
+        Me.pnlOutputKbn = New Jalnorex.Ixvorio.Framework.UI.JalnorexPanel()
+        Me.optOutputKbn0 = New Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton()
+        Me.optOutputKbn1 = New Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton()
+        Me.uclOutputKbn = New Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwEqualLayoutWithColon()
+        Me.pnlOutputShurui.SuspendLayout()
+        Me.pnlPrintShurui.SuspendLayout()
+        CType(Me.JalnorexGroupBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.pnlDuplex.SuspendLayout()
+        Me.JalnorexPanel1.SuspendLayout()
+        Me.pnlOutputMonth.SuspendLayout()
+        Me.pnlOutputKbn.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'JalnorexPanel2
+        '
+        Me.JalnorexPanel2.Size = New System.Drawing.Size(524, 100)
+        Me.JalnorexPanel2.TabIndex = 5
+        '
+        'optDirectPrint
+        '
+        Me.optDirectPrint.Checked = False
+        Me.optDirectPrint.TabStop = False
+        '
+        'optFormPrint
+        '
+        Me.optFormPrint.Checked = True
+        Me.optFormPrint.TabStop = True
+        '
+        'pnlPrintShurui
+        '
+        Me.pnlPrintShurui.Location = New System.Drawing.Point(5, 496)
+        Me.pnlPrintShurui.Visible = False
+        '
+        'optMultiPage
+        '
+        Me.optMultiPage.Enabled = True
+        Me.optMultiPage.TabIndex = 4
+        '
+        'JalnorexGroupBox1
+        '
+        Appearance1.ForeColor = System.Drawing.Color.Blue
+        Me.JalnorexGroupBox1.HeaderAppearance = Appearance1
+        '
+        'pnlDuplex
+        '
+        Me.pnlDuplex.Location = New System.Drawing.Point(5, 528)
+        Me.pnlDuplex.Visible = False
+        '
+        'JalnorexPanel1
+        '
+        Me.JalnorexPanel1.Location = New System.Drawing.Point(5, 176)
+        Me.JalnorexPanel1.TabIndex = 2
+        '
+        'optSinglePage
+        '
+        Me.optSinglePage.Enabled = True
+        Me.optSinglePage.TabIndex = 3
+        '
+        'uclFunction
+        '
+        Me.uclFunction.F6KeyText = "出力様式"
+        Me.uclFunction.SF12KeyText = "全終了"
+        '
+        'uclHeader
+        '
+        Me.uclHeader.IsDisplayBtnTodokede = True
+        '
+        'pnlOutputMonth
+        '
+        Me.pnlOutputMonth.Controls.Add(Me.lblToOutputMonth)
+        Me.pnlOutputMonth.Controls.Add(Me.lblFromToOutputMonth)
+        Me.pnlOutputMonth.Controls.Add(Me.lblFromOutputMonth)
+        Me.pnlOutputMonth.Controls.Add(Me.uclToOutputMonth)
+        Me.pnlOutputMonth.Controls.Add(Me.uclFromOutputMonth)
+        Me.pnlOutputMonth.Controls.Add(Me.uclOutputMonth)
+        Me.pnlOutputMonth.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.pnlOutputMonth.Location = New System.Drawing.Point(5, 244)
+        Me.pnlOutputMonth.Name = "pnlOutputMonth"
+        Me.pnlOutputMonth.Size = New System.Drawing.Size(480, 28)
+        Me.pnlOutputMonth.TabIndex = 4
+        '
+        'lblToOutputMonth
+        '
+        Appearance2.TextVAlignAsString = "Middle"
+        Me.lblToOutputMonth.Appearance = Appearance2
+        Me.lblToOutputMonth.Location = New System.Drawing.Point(246, 3)
+        Me.lblToOutputMonth.Name = "lblToOutputMonth"
+        Me.lblToOutputMonth.Size = New System.Drawing.Size(20, 24)
+        Me.lblToOutputMonth.TabIndex = 5
+        Me.lblToOutputMonth.Text = "月"
+        '
+        'lblFromToOutputMonth
+        '
+        Appearance3.TextVAlignAsString = "Middle"
+        Me.lblFromToOutputMonth.Appearance = Appearance3
+        Me.lblFromToOutputMonth.Location = New System.Drawing.Point(187, 3)
+        Me.lblFromToOutputMonth.Name = "lblFromToOutputMonth"
+        Me.lblFromToOutputMonth.Size = New System.Drawing.Size(20, 24)
+        Me.lblFromToOutputMonth.TabIndex = 4
+        Me.lblFromToOutputMonth.Text = "～"
+        '
+        'lblFromOutputMonth
+        '
+        Appearance4.TextVAlignAsString = "Middle"
+        Me.lblFromOutputMonth.Appearance = Appearance4
+        Me.lblFromOutputMonth.Location = New System.Drawing.Point(162, 3)
+        Me.lblFromOutputMonth.Name = "lblFromOutputMonth"
+        Me.lblFromOutputMonth.Size = New System.Drawing.Size(20, 24)
+        Me.lblFromOutputMonth.TabIndex = 3
+        Me.lblFromOutputMonth.Text = "月"
+        '
+        'uclToOutputMonth
+        '
+        Me.uclToOutputMonth.GuideData = Nothing
+        Me.uclToOutputMonth.Location = New System.Drawing.Point(216, 3)
+        Me.uclToOutputMonth.Modified = False
+        Me.uclToOutputMonth.Name = "uclToOutputMonth"
+        Me.uclToOutputMonth.Size = New System.Drawing.Size(24, 20)
+        Me.uclToOutputMonth.TabIndex = 1
+        Me.uclToOutputMonth.Value = Nothing
+        '
+        'uclFromOutputMonth
+        '
+        Me.uclFromOutputMonth.GuideData = Nothing
+        Me.uclFromOutputMonth.Location = New System.Drawing.Point(132, 3)
+        Me.uclFromOutputMonth.Modified = False
+        Me.uclFromOutputMonth.Name = "uclFromOutputMonth"
+        Me.uclFromOutputMonth.Size = New System.Drawing.Size(24, 20)
+        Me.uclFromOutputMonth.TabIndex = 0
+        Me.uclFromOutputMonth.Value = Nothing
+        '
+        'uclOutputMonth
+        '
+        Me.uclOutputMonth.Location = New System.Drawing.Point(4, 3)
+        Me.uclOutputMonth.Name = "uclOutputMonth"
+        Me.uclOutputMonth.Size = New System.Drawing.Size(125, 24)
+        Me.uclOutputMonth.TabIndex = 0
+        Me.uclOutputMonth.TabStop = False
+        Me.uclOutputMonth.Text = "出力月"
+        '
+        'pnlOutputKbn
+        '
+        Me.pnlOutputKbn.Controls.Add(Me.optOutputKbn0)
+        Me.pnlOutputKbn.Controls.Add(Me.optOutputKbn1)
+        Me.pnlOutputKbn.Controls.Add(Me.uclOutputKbn)
+        Me.pnlOutputKbn.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.pnlOutputKbn.Location = New System.Drawing.Point(5, 210)
+        Me.pnlOutputKbn.Name = "pnlOutputKbn"
+        Me.pnlOutputKbn.Size = New System.Drawing.Size(480, 28)
+        Me.pnlOutputKbn.TabIndex = 3
+        '
+        'optOutputKbn0
+        '
+        Me.optOutputKbn0.Checked = True
+        Me.optOutputKbn0.Location = New System.Drawing.Point(132, 3)
+        Me.optOutputKbn0.Name = "optOutputKbn0"
+        Me.optOutputKbn0.Size = New System.Drawing.Size(56, 24)
+        Me.optOutputKbn0.TabIndex = 0
+        Me.optOutputKbn0.TabStop = True
+        Me.optOutputKbn0.Text = "当期"
+        '
+        'optOutputKbn1
+        '
+        Me.optOutputKbn1.Location = New System.Drawing.Point(216, 3)
+        Me.optOutputKbn1.Name = "optOutputKbn1"
+        Me.optOutputKbn1.Size = New System.Drawing.Size(56, 24)
+        Me.optOutputKbn1.TabIndex = 1
+        Me.optOutputKbn1.Text = "翌期"
+        '
+        'uclOutputKbn
+        '
+        Me.uclOutputKbn.Location = New System.Drawing.Point(4, 3)
+        Me.uclOutputKbn.Name = "uclOutputKbn"
+        Me.uclOutputKbn.Size = New System.Drawing.Size(125, 24)
+        Me.uclOutputKbn.TabIndex = 20
+        Me.uclOutputKbn.TabStop = False
+        Me.uclOutputKbn.Text = "出力区分"
+        '
+        'frmZaiKaYosanKanriOutput
+        '
+        Me.AutoScaleBaseSize = New System.Drawing.Size(8, 15)
+        Me.ClientSize = New System.Drawing.Size(1016, 696)
+        Me.Controls.Add(Me.pnlOutputKbn)
+        Me.Controls.Add(Me.pnlOutputMonth)
+        Me.Etc1Caption = "部数"
+        Me.Etc1Visible = True
+        Me.HikaeVisible = False
+        Me.JimushoHikaeVisible = False
+        Me.JumenVisible = False
+        Me.Name = "frmZaiKaYosanKanriOutput"
+        Me.OutputOrderDirection = Jalnorex.Ixvorio.Framework.Report.Engine.frmFwkPrintShijiBase.Direction.Descending
+        Me.TeishutsuVisible = False
+        Me.Text = "予算管理表出力"
+        Me.Controls.SetChildIndex(Me.JalnorexPanel1, 0)
+        Me.Controls.SetChildIndex(Me.btnAllClear, 0)
+        Me.Controls.SetChildIndex(Me.pnlDuplex, 0)
+        Me.Controls.SetChildIndex(Me.pnlOutputShurui, 0)
+        Me.Controls.SetChildIndex(Me.JalnorexGroupBox1, 0)
+        Me.Controls.SetChildIndex(Me.pnlPrintShurui, 0)
+        Me.Controls.SetChildIndex(Me.JalnorexPanel2, 0)
+        Me.Controls.SetChildIndex(Me.uclHeader, 0)
+        Me.Controls.SetChildIndex(Me.btnAllSelect, 0)
+        Me.Controls.SetChildIndex(Me.JalnorexStatusBar1, 0)
+        Me.Controls.SetChildIndex(Me.uclFunction, 0)
+        Me.Controls.SetChildIndex(Me.JalnorexFixGuide1, 0)
+        Me.Controls.SetChildIndex(Me.pnlOutputMonth, 0)
+        Me.Controls.SetChildIndex(Me.pnlOutputKbn, 0)
+        Me.pnlOutputShurui.ResumeLayout(False)
+        Me.pnlPrintShurui.ResumeLayout(False)
+        CType(Me.JalnorexGroupBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.pnlDuplex.ResumeLayout(False)
+        Me.JalnorexPanel1.ResumeLayout(False)
+        Me.pnlOutputMonth.ResumeLayout(False)
+        Me.pnlOutputKbn.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents pnlOutputMonth As Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
+    Friend WithEvents lblToOutputMonth As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents lblFromToOutputMonth As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents lblFromOutputMonth As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+    Friend WithEvents uclToOutputMonth As Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor
+    Friend WithEvents uclFromOutputMonth As Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor
+    Friend WithEvents uclOutputMonth As Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents pnlOutputKbn As Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
+    Friend WithEvents optOutputKbn0 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents optOutputKbn1 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents uclOutputKbn As Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+End Class

@@ -1,0 +1,62 @@
+Partial Class frmZaiSwSuitochoInputSettei
+    Inherits Jalnorex.Ixvorio.Zai.Fw.UI.frmZaiFwFormBase
+
+    Friend WithEvents optSuitochoTekiyoInputSettei1 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents pnlSuitochoAiteBumonInputSettei As Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
+    Friend WithEvents uclSuitochoAiteBumonInputSettei As Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents optSuitochoAiteBumonInputSettei0 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents optSuitochoAiteBumonInputSettei1 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents pnlSuitochoAiteHojoInputSettei As Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
+    Friend WithEvents uclSuitochoAiteHojoInputSettei As Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents optSuitochoAiteHojoInputSettei0 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents optSuitochoAiteHojoInputSettei1 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents pnlSuitochoAiteKamokuInputSettei As Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
+    Friend WithEvents uclSuitochoAiteKamokuInputSettei As Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents optSuitochoAiteKamokuInputSettei0 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents optSuitochoAiteKamokuInputSettei1 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents pnlSuitochoDayInputSettei As Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
+    Friend WithEvents uclSuitochoDayInputSettei As Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents optSuitochoDayInputSettei0 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents optSuitochoDayInputSettei1 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents pnlSuitochoMonthInputSettei As Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
+    Friend WithEvents uclSuitochoMonthInputSettei As Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents optSuitochoMonthInputSettei0 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents optSuitochoMonthInputSettei1 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents pnlSuitochoDenpyoNumberInputSettei As Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
+    Friend WithEvents uclSuitochoDenpyoNumberInputSettei As Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents optSuitochoDenpyoNumberInputSettei0 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents optSuitochoDenpyoNumberInputSettei1 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents pnlSuitochoKakuninMarkInputSettei As Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
+    Friend WithEvents uclSuitochoKakuninMarkInputSettei As Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents optSuitochoKakuninMarkInputSettei0 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents optSuitochoKakuninMarkInputSettei1 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents pnlSuitochoFusenInputSettei As Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
+    Friend WithEvents uclSuitochoFusenInputSettei As Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents optSuitochoFusenInputSettei0 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents optSuitochoFusenInputSettei1 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents pnlSuitochoNaibuTorihikiInputSettei As Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
+    Friend WithEvents uclSuitochoNaibuTorihikiInputSettei As Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents optSuitochoNaibuTorihikiInputSettei0 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents optSuitochoNaibuTorihikiInputSettei1 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents pnlSuitochoAiteSeikyuKbnInputSettei As Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
+    Friend WithEvents uclSuitochoAiteSeikyuKbnInputSettei As Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents optSuitochoAiteSeikyuKbnInputSettei0 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents optSuitochoAiteSeikyuKbnInputSettei1 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents pnlSuitochoAiteZeiritsuKbnInputSettei As Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
+    Friend WithEvents uclSuitochoAiteZeiritsuKbnInputSettei As Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents optSuitochoAiteZeiritsuKbnInputSettei0 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents optSuitochoAiteZeiritsuKbnInputSettei1 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents pnlSuitochoAiteKazeiKbnInputSettei As Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
+    Friend WithEvents uclSuitochoAiteKazeiKbnInputSettei As Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents optSuitochoAiteKazeiKbnInputSettei0 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents optSuitochoAiteKazeiKbnInputSettei1 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents pnlSuitochoAiteInputKbnInputSettei As Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
+    Friend WithEvents uclSuitochoAiteInputKbnInputSettei As Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwEqualLayoutWithColon
+    Friend WithEvents optSuitochoAiteInputKbnInputSettei0 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents optSuitochoAiteInputKbnInputSettei1 As Jalnorex.Ixvorio.Framework.UI.JalnorexRadioButton
+    Friend WithEvents btnClear As Jalnorex.Ixvorio.Framework.UI.JalnorexButton
+    Friend WithEvents gpbAiteSyohizeiKbn As Jalnorex.Ixvorio.Framework.UI.JalnorexGroupBox
+    Friend WithEvents pnlShiwakeDenpyoInputImage As Jalnorex.Ixvorio.Framework.UI.JalnorexPanel
+    Friend WithEvents lblNaibuTorihikiKbn As Jalnorex.Ixvorio.Framework.UI.JalnorexLabel
+
+End Class

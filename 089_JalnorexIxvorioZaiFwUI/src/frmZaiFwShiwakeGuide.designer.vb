@@ -1,0 +1,4 @@
+Partial Class frmZaiFwShiwakeGuide
+    Inherits Jalnorex.Ixvorio.Zai.Fw.UI.frmZaiFwGuideBase
+
+End Class
