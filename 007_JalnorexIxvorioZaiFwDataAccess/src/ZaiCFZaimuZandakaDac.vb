@@ -1,6 +1,5 @@
 Imports Jalnorex.Ixvorio.Zai.Fw.Data
 Imports Jalnorex.Ixvorio.Framework.DataAccess.DacBase.ParameterCollection
-Imports Jalnorex.Ixvorio.Framework.DataAccess.DacBase.GetDataSet
 Imports Jalnorex.Ixvorio.Framework.Library.Attribute
 
 

@@ -29,7 +29,7 @@ Public Class ZaiFwShiwakeStakerData
         ' 1, 2 and 5 stored, new entries get 6, 7 and so on; numbers are reused only once the
         ' table is empty.
         Dim cnt As Integer = If(_ShiwakeStaker.C_ZaiTannitsuInfo.Rows.Count = 0, 0, _ShiwakeStaker.C_ZaiTannitsuInfo.Max(Function(x) x.InputSortNumber)) + 1
-        For Each data In shiwakeData
+        For Each data As CZaiTannitsuInfoData.C_ZaiTannitsuInfoRow In shiwakeData
             Dim row = _ShiwakeStaker.C_ZaiTannitsuInfo.FirstOrDefault(Function(x) _
                         x.JimushoID = data.JimushoID AndAlso
                         x.NaibuID = data.NaibuID AndAlso
@@ -218,7 +218,7 @@ Public Class ZaiFwShiwakeStakerData
     ''' earlier changes: with {1,2} then {2,3}, the entry that started as 1 ends up as 3.
     ''' </summary>
     Public Sub UpdateSerialNumber(ByVal usercontext As UserContextData, ByVal modifyData As List(Of Integer()))
-        For Each data In modifyData
+        For Each data As Integer() In modifyData
             Dim row = _ShiwakeStaker.C_ZaiTannitsuInfo.FirstOrDefault(Function(x) _
                         x.JimushoID = usercontext.JimushoID AndAlso
                         x.NaibuID = usercontext.Komonsaki.NaibuID AndAlso

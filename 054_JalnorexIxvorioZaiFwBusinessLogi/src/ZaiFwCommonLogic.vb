@@ -70,7 +70,7 @@ Public Class ZaiFwCommonLogic
     ''' <summary>
     ''' マスタ更新の通知を設定する
     ''' </summary>
-    Public Function SetMasterUpdate(ByVal usercontext As UserContextData, ByVal masterType As ZaiFwConst.UpdateMaster, ByVal paramater2 As String, ByVal paramater3 As String, Optional ByVal con As System.Data.SqlClient.SqlConnection = Nothing, Optional ByVal trans As System.Data.SqlClient.SqlTransaction = Nothing) As Object
+    Public Function SetMasterUpdate(ByVal usercontext As UserContextData, ByVal masterType As ZaiFwConst.UpdateMaster, Optional ByVal paramater2 As String = "", Optional ByVal paramater3 As String = "", Optional ByVal con As System.Data.SqlClient.SqlConnection = Nothing, Optional ByVal trans As System.Data.SqlClient.SqlTransaction = Nothing) As Object
         Dim dac As New FwkQueryNotificationInfoDac
         ' The enum member name is stored as text, so renaming a UpdateMaster member changes
         ' the stored value. con and trans let the notice join the caller's transaction.

@@ -47,7 +47,7 @@ Public Class ZaiFwHojoKamokuLogic
 
         Dim newds As ZaiCFHojoKamokuData
         newds = CType(dac.SelectInfo(usercontext.JimushoID, _
-                                 usercontext.Komonsaki.NaibuID, Nothing, Nothing), ZaiCFHojoKamokuData)
+                                 usercontext.Komonsaki.NaibuID), ZaiCFHojoKamokuData)
 
         Dim newds3 As New ZaiHojoKamokuData
         Dim i_Row3 As ZaiHojoKamokuData.M_ZaiHojoKamokuRow

@@ -51,7 +51,7 @@ Public Class ZaiFwSeikyuKbnLogic
         ' Checked before the 1900 clamp, so an unset date yields an empty list rather than the
         ' earliest set.
         If targetDate.Equals(DateTime.MinValue) Then
-            Return New List(Of ZaiFwSeikyuKbnData).AsReadOnly()
+            Return (New List(Of ZaiFwSeikyuKbnData)).AsReadOnly()
         End If
 
         ' Dates earlier than 1900/01/01 are looked up as 1900/01/01.

@@ -27,7 +27,7 @@ Public Class ZaiFwZeiritsuLogic
         Dim Data As ZaiZeiritsuData
 
         Dim JimushoID As String = UserContext.JimushoID
-        Dim NaibuID As String = UserContext.Komonsaki.NaibuID
+        Dim NaibuID As Integer = UserContext.Komonsaki.NaibuID
 
         Data = Dac.SelectInfo(JimushoID, NaibuID, Nothing, Nothing, Nothing)
 

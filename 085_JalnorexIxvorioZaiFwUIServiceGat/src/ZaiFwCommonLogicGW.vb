@@ -14,8 +14,8 @@ Public Class ZaiFwCommonLogicGW
 	Public Function SetMasterUpdate(
 			ByVal usercontext As UserContextData,
 			ByVal masterType As ZaiFwConst.UpdateMaster,
-			ByVal paramater2 As String,
-			ByVal paramater3 As String,
+			Optional ByVal paramater2 As String = "",
+			Optional ByVal paramater3 As String = "",
 			Optional ByVal con As SqlConnection = Nothing,
 			Optional ByVal trans As SqlTransaction = Nothing
 		) As Object

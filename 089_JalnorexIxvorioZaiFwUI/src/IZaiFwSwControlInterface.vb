@@ -6,4 +6,7 @@ Public Interface IZaiFwSwControlInterface
     ''' </summary>
     Sub SelectGuide(ByVal SelectCode As Object)
 
+    ''' <summary>ガイドを表示するか</summary>
+    Property IsShowGuide As Boolean
+
 End Interface

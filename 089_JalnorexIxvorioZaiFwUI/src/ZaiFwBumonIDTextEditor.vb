@@ -303,7 +303,7 @@ Partial Class ZaiFwBumonIDTextEditor
         End Set
     End Property
 
-    ReadOnly Property IsError() As Boolean
+    ReadOnly Property IsError() As Boolean Implements Framework.UI.IJalnorexErrorControl.IsError
         Get
             Return Me.txtBumonCode.IsError
         End Get

@@ -960,14 +960,14 @@ Public Class ZaiFwGenponKamokuIDTextEditor
 
 #Region "エラー管理"
 
-    Public Sub SetError()
+    Public Sub SetError() Implements IJalnorexErrorControl.SetError
         Me.txtKamokuCode.SetError()
     End Sub
-    Public Sub SetError(ByVal ErrorCaption As String, ByVal ErrorText As String)
+    Public Sub SetError(ByVal ErrorCaption As String, ByVal ErrorText As String) Implements IJalnorexErrorControl.SetError
         Me.txtKamokuCode.SetError(ErrorCaption, ErrorText)
     End Sub
 
-    Public Sub ClearError()
+    Public Sub ClearError() Implements IJalnorexErrorControl.ClearError
         Me.txtKamokuCode.ClearError()
     End Sub
 

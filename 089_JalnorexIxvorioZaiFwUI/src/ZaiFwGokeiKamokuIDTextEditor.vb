@@ -543,15 +543,15 @@ Public Class ZaiFwGokeiKamokuIDTextEditor
 
 #Region "5.エラー設定・解除関係"
 
-    Public Sub SetError()
+    Public Sub SetError() Implements Framework.UI.IJalnorexErrorControl.SetError
         Me.txtGokeiKamoku.SetError()
     End Sub
 
-    Public Sub SetError(ByVal ErrorCaption As String, ByVal ErrorText As String)
+    Public Sub SetError(ByVal ErrorCaption As String, ByVal ErrorText As String) Implements Framework.UI.IJalnorexErrorControl.SetError
         Me.txtGokeiKamoku.SetError(ErrorCaption, ErrorText)
     End Sub
 
-    Public Sub ClearError()
+    Public Sub ClearError() Implements Framework.UI.IJalnorexErrorControl.ClearError
         Me.txtGokeiKamoku.ClearError()
     End Sub
 

@@ -944,7 +944,7 @@ Public Class ZaiFwHojoIDTextEditor
         txtHojoCode.ClearError()
     End Sub
 
-    Public Sub CloseTip() Implements Framework.UI.IJalnorexErrorControl.CloseTip
+    Public Sub CloseTip()
         txtHojoCode.CloseTip()
     End Sub
 

@@ -690,7 +690,7 @@ Public Class ZaiFwKakuninMarkComboEditor
     ''' エラー状態を設定します。
     ''' </summary>
     ''' <remarks></remarks>
-    Public Sub SetError()
+    Public Sub SetError() Implements Framework.UI.IJalnorexErrorControl.SetError
         Me.cboKakuninMark.SetError()
     End Sub
     ''' <summary>
@@ -699,14 +699,14 @@ Public Class ZaiFwKakuninMarkComboEditor
     ''' <param name="ErrorCaption">エラーキャプション</param>
     ''' <param name="ErrorText">エラー内容</param>
     ''' <remarks></remarks>
-    Public Sub SetError(ByVal ErrorCaption As String, ByVal ErrorText As String)
+    Public Sub SetError(ByVal ErrorCaption As String, ByVal ErrorText As String) Implements Framework.UI.IJalnorexErrorControl.SetError
         Me.cboKakuninMark.SetError(ErrorCaption, ErrorText)
     End Sub
     ''' <summary>
     ''' エラー状態をクリアします。
     ''' </summary>
     ''' <remarks></remarks>
-    Public Sub ClearError()
+    Public Sub ClearError() Implements Framework.UI.IJalnorexErrorControl.ClearError
         Me.cboKakuninMark.ClearError()
     End Sub
 End Class

@@ -1084,21 +1084,21 @@ Partial Public Class ZaiFwKamokuIDTextEditor
     ''' <summary>
     ''' エラーを表示する
     ''' </summary>
-    Public Sub SetError()
+    Public Sub SetError() Implements IJalnorexErrorControl.SetError
         txtKamokuCode.SetError()
     End Sub
 
     ''' <summary>
     ''' エラーを表示する
     ''' </summary>
-    Public Sub SetError(ByVal ErrorCaption As String, ByVal ErrorText As String)
+    Public Sub SetError(ByVal ErrorCaption As String, ByVal ErrorText As String) Implements IJalnorexErrorControl.SetError
         txtKamokuCode.SetError(ErrorCaption, ErrorText)
     End Sub
 
     ''' <summary>
     ''' エラーを解除する
     ''' </summary>
-    Public Sub ClearError()
+    Public Sub ClearError() Implements IJalnorexErrorControl.ClearError
         txtKamokuCode.ClearError()
     End Sub
 

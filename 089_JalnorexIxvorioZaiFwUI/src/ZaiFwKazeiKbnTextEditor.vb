@@ -856,7 +856,7 @@ Partial Public Class ZaiFwKazeiKbnTextEditor : Implements IJalnorexErrorControl
     ''' pick.
     ''' </summary>
     <Browsable(False)> _
-    Public Property Modified() As Boolean Implements IJalnorexErrorControl.Modified
+    Public Property Modified() As Boolean
         Get
             Return Me.txtKazeiKbn.Modified
         End Get
@@ -961,7 +961,7 @@ Partial Public Class ZaiFwKazeiKbnTextEditor : Implements IJalnorexErrorControl
     ''' Tipをクローズする
     ''' </summary>
     ''' <remarks></remarks>
-    Public Sub CloseTip() Implements IJalnorexErrorControl.CloseTip
+    Public Sub CloseTip()
         Me.txtKazeiKbn.CloseTip()
     End Sub
 

@@ -197,7 +197,7 @@ Public Class ZaiFwSwBumonIDTextEditor
     ''' <summary>
     ''' ガイドを表示するかどうかを取得または設定します。
     ''' </summary>
-    Public Property IsShowGuide() As Boolean
+    Public Property IsShowGuide() As Boolean Implements IZaiFwSwControlInterface.IsShowGuide
         Get
             Return Me.m_IsShowGuide
         End Get

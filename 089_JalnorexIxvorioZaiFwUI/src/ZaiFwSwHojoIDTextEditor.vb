@@ -198,7 +198,7 @@ Public Partial Class ZaiFwSwHojoIDTextEditor
     ''' <returns></returns>
     ''' <remarks></remarks>
     <System.ComponentModel.Browsable(False)> _
-    Public Property IsShowGuide() As Boolean Implements Framework.UI.IJalnorexErrorControl.IsShowGuide
+    Public Property IsShowGuide() As Boolean Implements IZaiFwSwControlInterface.IsShowGuide
         Get
             ' Stored on this control only. It is not passed to the inner editor.
             Return m_IsShowGuide

@@ -207,7 +207,7 @@ Public Class ZaiFwSwInputKbnTextEditor
         End Get
     End Property
 
-    Public Property IsShowGuide As Boolean
+    Public Property IsShowGuide As Boolean Implements IZaiFwSwControlInterface.IsShowGuide
         Get
             Return m_IsShowGuide
         End Get

@@ -234,7 +234,7 @@ Partial Public Class ZaiFwSwKamokuIDTextEditor
     ''' <value></value>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Property IsShowGuide As Boolean
+    Public Property IsShowGuide As Boolean Implements IZaiFwSwControlInterface.IsShowGuide
         Get
             Return Me.m_IsShowGuide
         End Get
@@ -585,15 +585,15 @@ Partial Public Class ZaiFwSwKamokuIDTextEditor
         RaiseEvent GuideSelected(SelectCode)
     End Sub
 
-    Public Sub SetError()
+    Public Sub SetError() Implements IJalnorexErrorControl.SetError
         Me.txtKamokuCode.SetError()
     End Sub
 
-    Public Sub SetError(ByVal ErrorCaption As String, ByVal ErrorText As String)
+    Public Sub SetError(ByVal ErrorCaption As String, ByVal ErrorText As String) Implements IJalnorexErrorControl.SetError
         Me.txtKamokuCode.SetError(ErrorCaption, ErrorText)
     End Sub
 
-    Public Sub ClearError()
+    Public Sub ClearError() Implements IJalnorexErrorControl.ClearError
         Me.txtKamokuCode.ClearError()
     End Sub
 

@@ -147,7 +147,7 @@ Public Property DBValue() As Object
     ' 　　　　  :
     '============================================================================
     Private m_IsShowGuide As Boolean = True
-    Public Property IsShowGuide() As Boolean
+    Public Property IsShowGuide() As Boolean Implements IZaiFwSwControlInterface.IsShowGuide
         Get
             Return m_IsShowGuide
         End Get
@@ -431,7 +431,7 @@ Public Property DBValue() As Object
     ''' <remarks>
     ''' エラーアイコンは表示されません
     ''' </remarks>
-    Public Sub SetError()
+    Public Sub SetError() Implements IJalnorexErrorControl.SetError
         ' This overload sets the error state with no caption or text.
         txtKazeiKbn.SetError()
     End Sub
@@ -441,14 +441,14 @@ Public Property DBValue() As Object
     ''' </summary>
     ''' <param name="ErrorCaption">エラーメッセージのタイトル</param>
     ''' <param name="ErrorText">エラーメッセージの本文</param>
-    Public Sub SetError(ByVal ErrorCaption As String, ByVal ErrorText As String)
+    Public Sub SetError(ByVal ErrorCaption As String, ByVal ErrorText As String) Implements IJalnorexErrorControl.SetError
         txtKazeiKbn.SetError(ErrorCaption, ErrorText)
     End Sub
 
     ''' <summary>
     ''' エラー状態を解除する
     ''' </summary>
-    Public Sub ClearError()
+    Public Sub ClearError() Implements IJalnorexErrorControl.ClearError
         txtKazeiKbn.ClearError()
     End Sub
 

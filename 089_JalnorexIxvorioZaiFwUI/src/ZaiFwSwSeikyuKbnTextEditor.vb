@@ -678,7 +678,7 @@ Public Class ZaiFwSwSeikyuKbnTextEditor
         End Get
     End Property
 
-    Public Property IsShowGuide() As Boolean
+    Public Property IsShowGuide() As Boolean Implements IZaiFwSwControlInterface.IsShowGuide
         Get
             Return Me.m_IsShowGuide
         End Get

@@ -163,7 +163,7 @@ Public Partial Class ZaiFwSwShiwakeStackerTextEditor
     ''' <summary>
     ''' エラー状態
     ''' </summary>
-    Public ReadOnly Property IsError As Boolean
+    Public ReadOnly Property IsError As Boolean Implements Framework.UI.IJalnorexErrorControl.IsError
         Get
             Return Me.txtShiwakeStacker.IsError
         End Get
@@ -171,7 +171,7 @@ Public Partial Class ZaiFwSwShiwakeStackerTextEditor
 
     ''' <summary>ガイド連動フラグ</summary>
     <Browsable(False)>
-    Public Property IsShowGuide As Boolean
+    Public Property IsShowGuide As Boolean Implements IZaiFwSwControlInterface.IsShowGuide
         Get
             Return m_IsShowGuide
         End Get

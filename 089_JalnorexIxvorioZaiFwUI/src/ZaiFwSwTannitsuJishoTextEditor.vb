@@ -145,7 +145,7 @@ Partial Public Class ZaiFwSwTannitsuJishoTextEditor
 #End Region
 
 #Region "プロフィールデリゲート"
-    Public Property IsShowGuide As Boolean
+    Public Property IsShowGuide As Boolean Implements IZaiFwSwControlInterface.IsShowGuide
         Set(ByVal Value As Boolean)
             m_IsShowGuide = Value
         End Set
@@ -277,7 +277,7 @@ Partial Public Class ZaiFwSwTannitsuJishoTextEditor
             ' When the form's VerR07 item is false, the numbering label is hidden and the text box
             ' stops anchoring to the bottom. The control then shrinks to the text box height, for
             ' example from the designer's 35 down to 18.
-            If Not m_ParentForm.Item("VerR07") Then
+            If Not m_ParentForm("VerR07") Then
                 Me.lblSelectDenpyoNumber.Visible = False
                 Me.txtShiwakeJisho.Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
                 Me.Height = Me.txtShiwakeJisho.Height
@@ -345,7 +345,7 @@ Partial Public Class ZaiFwSwTannitsuJishoTextEditor
             ' These keys only apply with VerR07. Down always selects shared numbering (同一番号) and
             ' Up always selects consecutive numbering (連番). The key is marked handled even when
             ' the mode already matches, so the arrow never reaches the editor.
-            If m_ParentForm.Item("VerR07") Then
+            If m_ParentForm("VerR07") Then
                 If e.KeyData = Keys.Down Then
                     If Me.DenpyoNumberNumbering = False Then
                         Me.DenpyoNumberNumbering = True
@@ -581,15 +581,15 @@ Partial Public Class ZaiFwSwTannitsuJishoTextEditor
         RaiseEvent GuideSelected(SelectCode)
     End Sub
 
-    Public Sub SetError()
+    Public Sub SetError() Implements IJalnorexErrorControl.SetError
         txtShiwakeJisho.SetError()
     End Sub
 
-    Public Sub SetError(ByVal ErrorCaption As String, ByVal ErrorText As String)
+    Public Sub SetError(ByVal ErrorCaption As String, ByVal ErrorText As String) Implements IJalnorexErrorControl.SetError
         txtShiwakeJisho.SetError(ErrorCaption, ErrorText)
     End Sub
 
-    Public Sub ClearError()
+    Public Sub ClearError() Implements IJalnorexErrorControl.ClearError
         txtShiwakeJisho.ClearError()
     End Sub
 

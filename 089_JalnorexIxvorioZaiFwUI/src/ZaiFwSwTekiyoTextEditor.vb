@@ -1120,7 +1120,7 @@ Public Class ZaiFwSwTekiyoTextEditor
 
 #End Region
 
-    Public Property IsShowGuide() As Boolean
+    Public Property IsShowGuide() As Boolean Implements IZaiFwSwControlInterface.IsShowGuide
         Get
             Return m_IsShowGuide
         End Get

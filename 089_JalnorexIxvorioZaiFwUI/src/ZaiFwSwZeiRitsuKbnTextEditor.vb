@@ -513,7 +513,7 @@ Public Class ZaiFwSwZeiRitsuKbnTextEditor
         End Get
     End Property
 
-    Public Property IsShowGuide As Boolean
+    Public Property IsShowGuide As Boolean Implements IZaiFwSwControlInterface.IsShowGuide
         Get
             Return m_IsShowGuide
         End Get
@@ -524,7 +524,7 @@ Public Class ZaiFwSwZeiRitsuKbnTextEditor
 
     ''' <summary>エラー時、フォーカスがある場合の背景色を取得または設定します。</summary>
     <DefaultValue(GetType(Color), "Window")> _
-    Public Property FocusBackColor() As Color Implements IJalnorexErrorControl.FocusBackColor
+    Public Property FocusBackColor() As Color
         Get
             Return txtZeiRitsuKbn.FocusBackColor
         End Get
@@ -535,7 +535,7 @@ Public Class ZaiFwSwZeiRitsuKbnTextEditor
 
     ''' <summary>エラー時、フォーカスがある場合の前景色を取得または設定します。</summary>
     <DefaultValue(GetType(Color), "Black")> _
-    Public Property FocusForeColor() As Color Implements IJalnorexErrorControl.FocusForeColor
+    Public Property FocusForeColor() As Color
         Get
             Return txtZeiRitsuKbn.FocusForeColor
         End Get
@@ -546,7 +546,7 @@ Public Class ZaiFwSwZeiRitsuKbnTextEditor
 
     ''' <summary>コントロールが無効な状態の時の背景色を取得または設定します。</summary>
     <DefaultValue(GetType(Color), "Control")> _
-    Public Property DisabledBackColor() As Color Implements IJalnorexErrorControl.DisabledBackColor
+    Public Property DisabledBackColor() As Color
         Get
             Return txtZeiRitsuKbn.DisabledBackColor
         End Get
@@ -561,7 +561,7 @@ Public Class ZaiFwSwZeiRitsuKbnTextEditor
 
     ''' <summary>コントロールが無効な状態の時の前景色を取得または設定します。</summary>
     <DefaultValue(GetType(Color), "GrayText")> _
-    Public Property DisabledForeColor() As Color Implements IJalnorexErrorControl.DisabledForeColor
+    Public Property DisabledForeColor() As Color
         Get
             Return txtZeiRitsuKbn.DisabledForeColor
         End Get

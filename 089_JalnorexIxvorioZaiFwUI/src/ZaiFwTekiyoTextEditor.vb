@@ -928,7 +928,7 @@ Partial Public Class ZaiFwTekiyoTextEditor
     ''' <param name="ErrorCaption">エラータイトル表示</param>
     ''' <param name="ErrorText">エラー表示メッセージ</param>
     ''' <remarks></remarks>
-    Public Overloads Sub SetError(ByVal ErrorCaption As String, ByVal ErrorText As String)
+    Public Overloads Sub SetError(ByVal ErrorCaption As String, ByVal ErrorText As String) Implements IJalnorexErrorControl.SetError
         Me.txtTekiyo.SetError(ErrorCaption, ErrorText)
     End Sub
 

@@ -931,7 +931,7 @@ Public Class ZaiFwTsukiAppointTextEditor
     ''' エラープロバインダーを設定する
     ''' </summary>
     ''' <remarks></remarks>
-    Public Sub SetError()
+    Public Sub SetError() Implements IJalnorexErrorControl.SetError
         ' Marks the inner editor so that IsError then reads True.
         Me.txtTsukiAppoint.SetError()
     End Sub
@@ -945,7 +945,7 @@ Public Class ZaiFwTsukiAppointTextEditor
     ''' エラープロバインダーを設定する
     ''' </summary>
     ''' <remarks></remarks>
-    Public Sub SetError(ByVal ErrorCaption As String, ByVal ErrorText As String)
+    Public Sub SetError(ByVal ErrorCaption As String, ByVal ErrorText As String) Implements IJalnorexErrorControl.SetError
         Me.txtTsukiAppoint.SetError(ErrorCaption, ErrorText)
     End Sub
     '----------------------------------------------------------------------------------
@@ -958,7 +958,7 @@ Public Class ZaiFwTsukiAppointTextEditor
     ''' エラープロバインダーを解除する
     ''' </summary>
     ''' <remarks></remarks>
-    Public Sub ClearError()
+    Public Sub ClearError() Implements IJalnorexErrorControl.ClearError
         Me.txtTsukiAppoint.ClearError()
     End Sub
 

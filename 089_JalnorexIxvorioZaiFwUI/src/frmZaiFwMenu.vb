@@ -59,6 +59,7 @@ Partial Public Class frmZaiFwMenu
     Private m_ZaiBasicInfoData As Zai.Fw.Data.ZaiBasicInfoData
     Private m_CmmBumonData As Zai.Fw.Data.CmmZaiKomonsakiBumonInfoData = Nothing
     Private m_FintechInfoData As Zai.Fw.Data.ZaiFintechInfoData = Nothing
+    Private _UserMenuData As Zai.Fw.Data.ZaiUserSetteiMenuData
     Private m_MenuPageUser As ZaiFwMenuPageUser
     Private m_MenuPageJizenToroku As ZaiFwMenuPageJizenToroku
     Private m_MenuPageShiwakeInputGetsuji As ZaiFwMenuPageShiwakeInputGetsuji

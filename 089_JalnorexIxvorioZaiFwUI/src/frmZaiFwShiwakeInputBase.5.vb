@@ -276,7 +276,7 @@ Partial Class frmZaiFwShiwakeInputBase
         Get
             ' No guard: the data holder must exist, and optionNumber must be a valid entry in
             ' OptionLicense.
-            Return m_ShiwakeInputBaseDataHolder.OptionLicense.Item(optionNumber)
+            Return m_ShiwakeInputBaseDataHolder.OptionLicense(optionNumber)
         End Get
     End Property
 

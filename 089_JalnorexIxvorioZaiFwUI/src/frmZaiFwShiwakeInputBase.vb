@@ -228,10 +228,10 @@ Partial Public Class frmZaiFwShiwakeInputBase
     ''' 現在の仕訳入力部の誘導上情報を格納する列挙子
     ''' </summary>
     ''' <remarks></remarks>
-    Private Enum BackupGuideDataState
+    Private Enum GuideAreaState
         ''' <summary>
-        ''' UnInputArea is 0, so it is the state backupGuideData holds until something assigns it.
-        ''' Keep it first, or the default state of the field changes.
+        ''' UnInputArea is 0, so it is the default state.
+        ''' Keep it first, or the default state changes.
         ''' </summary>
         UnInputArea    '未入力
 

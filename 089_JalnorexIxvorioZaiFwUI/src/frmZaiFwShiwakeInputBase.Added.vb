@@ -1,0 +1,78 @@
+Imports System.Threading
+Imports Jalnorex.Ixvorio.Framework.Data
+Imports Jalnorex.Ixvorio.Framework.UI
+
+Partial Public Class frmZaiFwShiwakeInputBase
+
+    ''' <summary>
+    ''' ロード。仕訳画面データホルダー(画面を開くときに渡されたもの、なければ作成)を受け取り、
+    ''' 排他を登録し、基礎データとガイドを用意してロード済みにします。エッサムIDの確認は別スレッドで行います。
+    ''' 排他が取れないときは画面を閉じ、IsExclusionError を立てます(派生画面のロードはそれを見て止まります)。
+    ''' </summary>
+    Private Sub frmZaiFwShiwakeInputBase_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        If Me.DesignMode Then Return
+        Try
+            '仕訳画面データホルダー
+            If m_ShiwakeInputBaseDataHolder Is Nothing Then
+                Dim holder As ZaiFwShiwakeInputBaseDataHolder = TryCast(Me.DataHolder, ZaiFwShiwakeInputBaseDataHolder)
+                If holder Is Nothing Then holder = ZaiFwUIUtil.CreateZaiFwShiwakeInputBaseDataHolder(Me.UserContext)
+                m_ShiwakeInputBaseDataHolder = holder
+            End If
+
+            '排他パラメータ
+            exParam.ExclusionGuid = Guid.NewGuid.ToString()
+            exParam.JimushoID = UserContext.JimushoID
+            exParam.UserID = UserContext.User.UserID
+            exParam.NaibuID = UserContext.Komonsaki.NaibuID
+            exParam.FromNendo = UserContext.Komonsaki.FromBasicJigyoNendo
+            exParam.ToNendo = UserContext.Komonsaki.ToBasicJigyoNendo
+            exParam.SystemFromNendo = UserContext.Komonsaki.FromJigyoNendo
+            exParam.SystemToNendo = UserContext.Komonsaki.ToJigyoNendo
+            exParam.SubSystemID = UserContext.SubSystemID
+            exParam.DetailesFuncID = m_ExclusionFuncID
+            '副入力では入力担当者ごとの排他にする
+            If ZaiFwUIUtil.CommonControl(UserContext).isSubInput Then
+                SetSubinputExclusion()
+            End If
+
+            If m_UseExclusion AndAlso Not SetExclusion() Then
+                m_isExclusionError = True
+                Me.WindowState = FormWindowState.Minimized
+                Me.Hide()
+                CloseMe()
+                Return
+            End If
+
+            '過年度顧問先データの編集抑止
+            m_IsPastNoEdit = ZaiFwUIUtil.CommonControl(UserContext).isPastNoEdit
+
+            '基礎データ・ガイド
+            GetCommonData()
+            InitImplantGuide()
+
+            m_IsLoaded = True
+            PanelSizeSetting()
+
+            'エッサムID・請求書番号の確認
+            Dim jalnorexIDThread As New Thread(AddressOf GetJalnorexIDThread)
+            jalnorexIDThread.IsBackground = True
+            jalnorexIDThread.Start()
+
+        Catch ex As Exception
+            UIUtil.ShowErrorMessage("画面表示時の処理でエラーが発生しました。", ex)
+        End Try
+    End Sub
+
+    ''' <summary>残高ガイドを広げて表示しているか(残高ガイドの画面が設定します)</summary>
+    <System.ComponentModel.Browsable(False)>
+    Public Property IsExpansioned As Boolean
+
+    ''' <summary>R07 の機能が使えるか</summary>
+    <System.ComponentModel.Browsable(False)>
+    Public ReadOnly Property IsVerR07 As Boolean
+        Get
+            Return Me.IsOptionLicence("VerR07")
+        End Get
+    End Property
+
+End Class

@@ -1,0 +1,49 @@
+Imports System.ComponentModel
+
+Namespace Jalnorex.Ixvorio.Framework.UI
+
+    ''' <summary>
+    ''' チェックボックス
+    ''' </summary>
+    Public Class JalnorexCheckEditor
+        Inherits System.Windows.Forms.CheckBox
+
+        Private m_Appearance As Infragistics.Win.Appearance
+        Private m_BackColorInternal As Color = Color.Empty
+
+        Public Shadows Property Appearance As Infragistics.Win.Appearance
+            Get
+                If m_Appearance Is Nothing Then m_Appearance = New Infragistics.Win.Appearance()
+                Return m_Appearance
+            End Get
+            Set(value As Infragistics.Win.Appearance)
+                m_Appearance = value
+                If value IsNot Nothing Then value.ApplyTo(Me)
+            End Set
+        End Property
+
+        Public Property BackColorInternal As Color
+            Get
+                Return m_BackColorInternal
+            End Get
+            Set(value As Color)
+                m_BackColorInternal = value
+                If Not value.IsEmpty Then
+                    Try
+                        MyBase.BackColor = value
+                    Catch ex As ArgumentException
+                    End Try
+                End If
+            End Set
+        End Property
+
+    End Class
+
+    ''' <summary>
+    ''' ラジオボタン
+    ''' </summary>
+    Public Class JalnorexRadioButton
+        Inherits System.Windows.Forms.RadioButton
+    End Class
+
+End Namespace

@@ -1,0 +1,510 @@
+Imports System.ComponentModel
+Imports GrapeCity.Win.ElTabelle
+
+Namespace Jalnorex.Ixvorio.Framework.UI
+
+    ''' <summary>
+    ''' 入力欄に付く選択ガイド。DisplayGuide で渡されたデータ(GuideView)を ColumnFormats の列で一覧表示し、
+    ''' 選ばれた行のコード(DataIndexTargetCode 列)を対象コントロールへ設定して GuideClose(True) を通知します。
+    ''' Esc で閉じたときは GuideClose(False) です。
+    ''' </summary>
+    Public Class JalnorexGuide2
+        Inherits System.ComponentModel.Component
+
+        Public Enum GuidePos
+            [Default] = 0
+            Default_Normal = 0
+            NotSet = 0
+            NULL_TYPE = 0
+            Auto = 0
+            BottomLeft = 1
+            LeftBottom = 1
+            PosDown = 1
+            CELL = 1
+            EachPosition = 1
+            BottoomRight = 2
+            BOTTOMIN_RIGHTSIDE = 2
+            TopLeft = 3
+            LU = 3
+            top = 3
+            TopRight = 4
+            Left = 5
+            GuideCustom = 6
+        End Enum
+
+        ''' <summary>ガイドの列の表示設定</summary>
+        Public Class GuideColumnFormat
+            Public Property Name As String = ""
+            Public Property ColumnWidth As Integer = 80
+            Public Property Visible As Boolean = True
+            Public Property Format As String = ""
+            Public Property Alignment As HorizontalAlignment
+        End Class
+
+        Public Event GuideClose(ByVal sender As Object, ByVal e As Boolean)
+
+        ''' <summary>表示中のガイドの画面(表示していないときは Nothing)</summary>
+        Protected m_GuideForm As JalnorexGuideForm2
+        Private m_GuideView As DataView
+
+        Public Sub New()
+            MyBase.New()
+        End Sub
+
+        Public Sub New(ByVal container As IContainer)
+            Me.New()
+            If container IsNot Nothing Then container.Add(Me)
+        End Sub
+
+        Public Property GuideTitle As String = ""
+        Public Property ColumnFormats As GuideColumnFormat()
+        Public Property DataIndexTargetCode As Integer
+        Public Property DataIndexTargetName As Integer = -1
+        Public Property DataIndexNarrowCode As Integer = -1
+        Public Property DataIndexNarrowName As Integer = -1
+        Public Property GuideViewName As String = ""
+        Public Property IsAddGuide As Boolean
+        Public Property IsBigGuide As Boolean
+        Public Property IsNarrow As Boolean
+        Public Property IsViewConnect As Boolean
+        Public Property NarrowLock As Boolean
+        Public Property TargetControl As Control
+        Public Property NarrowControl As Control
+        Public Property TargetMRowSheet As MultiRowSheet
+        Public Property TargetMRowSheetPosition As Object
+        Public Property NarrowMRowSheet As MultiRowSheet
+        Public Property NarrowMRowSheetPosition As Object
+        Public Property TargetWorkSheet As Sheet
+        Public Property TargetWorkSheetPosition As Object
+        Public Property NarrowWorkSheet As Sheet
+        Public Property NarrowWorkSheetPosition As Object
+        Public Property ParentForm As FormBase
+        Public Property GuidePosition As GuidePos
+        Public Property GuidePositionID As String
+        Public Property GuideSize As Size = New Size(304, 400)
+        Public Property GuideFormType As Type
+        Public Property Font As Font = Control.DefaultFont
+
+        ''' <summary>表示中のガイドの一覧(表示していないときは Nothing)</summary>
+        <Browsable(False)>
+        Public ReadOnly Property DgdGuide As JalnorexSheetEx
+            Get
+                If m_GuideForm Is Nothing OrElse m_GuideForm.IsDisposed Then Return Nothing
+                Return m_GuideForm.DgdGuide
+            End Get
+        End Property
+
+        ''' <summary>ガイドに表示しているデータ</summary>
+        <Browsable(False)>
+        Public ReadOnly Property GuideView As DataView
+            Get
+                If m_GuideView Is Nothing Then m_GuideView = New DataView()
+                Return m_GuideView
+            End Get
+        End Property
+
+        ''' <summary>データを一覧にしてガイドを表示します</summary>
+        Public Sub DisplayGuide(ByVal ds As DataSet)
+            If ds Is Nothing OrElse ds.Tables.Count = 0 Then Return
+            Dim table As DataTable = If(GuideViewName <> "" AndAlso ds.Tables.Contains(GuideViewName), ds.Tables(GuideViewName), ds.Tables(0))
+            m_GuideView = New DataView(table)
+            If m_GuideForm Is Nothing OrElse m_GuideForm.IsDisposed Then
+                ' GuideFormType があればその画面(JalnorexGuideForm2 の派生)で表示します
+                m_GuideForm = If(GuideFormType IsNot Nothing, CType(Activator.CreateInstance(GuideFormType), JalnorexGuideForm2), New JalnorexGuideForm2())
+                m_GuideForm.Guide = Me
+                AddHandler m_GuideForm.DgdGuide.CellDoubleClick, Sub(s, e) SenderCellClick()
+                AddHandler m_GuideForm.DgdGuide.KeyDown, AddressOf Guide_KeyDown
+                AddHandler m_GuideForm.GuideViewChanged, Sub(s, e) RefreshGuide()
+                AddHandler m_GuideForm.FormClosed, Sub(s, e) m_GuideForm = Nothing
+            End If
+            m_GuideForm.Text = GuideTitle
+            m_GuideForm.Font = Me.Font
+            m_GuideForm.Size = GuideSize
+            m_GuideForm.GuideView = m_GuideView
+            RefreshGuide()
+            m_GuideForm.SetGuidePosition()
+            Dim anchor As Control = If(TargetControl, CType(TargetMRowSheet, Control))
+            If Not m_GuideForm.Visible Then m_GuideForm.Show(If(anchor IsNot Nothing, anchor.FindForm(), Nothing))
+        End Sub
+
+        ''' <summary>GuideView の内容で一覧を作り直します</summary>
+        Public Sub RefreshGuide()
+            If m_GuideForm Is Nothing Then Return
+            Dim sheet As JalnorexSheetEx = m_GuideForm.DgdGuide
+            Dim view As DataView = GuideView
+            sheet.Redraw = False
+            sheet.Clear()
+            Dim cols As Integer = If(ColumnFormats Is Nothing, If(view.Table Is Nothing, 0, view.Table.Columns.Count), ColumnFormats.Length)
+            sheet.MaxColumns = cols
+            sheet.MaxRows = view.Count
+            For c As Integer = 0 To cols - 1
+                If ColumnFormats IsNot Nothing AndAlso ColumnFormats(c) IsNot Nothing Then
+                    sheet.Columns(c).Caption = ColumnFormats(c).Name
+                    sheet.Columns(c).Width = ColumnFormats(c).ColumnWidth
+                    sheet.Columns(c).Hidden = Not ColumnFormats(c).Visible
+                End If
+                For r As Integer = 0 To view.Count - 1
+                    If view.Table IsNot Nothing AndAlso c < view.Table.Columns.Count Then sheet(c, r).Value = view(r)(c)
+                Next
+            Next
+            sheet.Redraw = True
+        End Sub
+
+        ''' <summary>選ばれた行(ガイドの現在行)を対象に設定してガイドを閉じます</summary>
+        Public Sub SenderCellClick()
+            Dim sheet As JalnorexSheetEx = DgdGuide
+            If sheet Is Nothing Then Return
+            Dim r As Integer = sheet.ActivePosition.Row
+            If r >= 0 AndAlso r < GuideView.Count Then
+                Dim row As DataRowView = GuideView(r)
+                If TargetControl IsNot Nothing AndAlso DataIndexTargetCode >= 0 AndAlso DataIndexTargetCode < row.Row.Table.Columns.Count Then
+                    TargetControl.Text = Convert.ToString(row(DataIndexTargetCode))
+                End If
+                If NarrowControl IsNot Nothing AndAlso DataIndexTargetName >= 0 AndAlso DataIndexTargetName < row.Row.Table.Columns.Count Then
+                    NarrowControl.Text = Convert.ToString(row(DataIndexTargetName))
+                End If
+            End If
+            CloseGuide(True)
+        End Sub
+
+        ''' <summary>ガイドを閉じ、GuideClose を通知します</summary>
+        Public Sub CloseGuide(ByVal selected As Boolean)
+            If m_GuideForm IsNot Nothing Then
+                m_GuideForm.Close()
+                m_GuideForm = Nothing
+            End If
+            RaiseEvent GuideClose(Me, selected)
+        End Sub
+
+        ''' <summary>列見出しのクリックで並べ替えるか</summary>
+        Public Property isHeaderSort As Boolean = True
+        ''' <summary>入力で前方一致の絞り込みをするか</summary>
+        Public Property isPrefixSearch As Boolean = True
+
+        ''' <summary>
+        ''' ガイドを閉じます。表示中で一覧に現在行があれば、その行だけを持つデータを返します(なければ Nothing)。
+        ''' </summary>
+        Public Function DeleteGuide() As DataSet
+            Dim result As DataSet = Nothing
+            Dim sheet As JalnorexSheetEx = DgdGuide
+            If sheet IsNot Nothing AndAlso m_GuideForm.Visible Then
+                Dim r As Integer = sheet.ActivePosition.Row
+                If r >= 0 AndAlso r < GuideView.Count Then
+                    Dim table As DataTable = GuideView.Table.Clone()
+                    table.ImportRow(GuideView(r).Row)
+                    result = New DataSet()
+                    result.Tables.Add(table)
+                End If
+            End If
+            If m_GuideForm IsNot Nothing Then
+                m_GuideForm.Close()
+                m_GuideForm = Nothing
+            End If
+            Return result
+        End Function
+
+        ''' <summary>ガイドの一覧を 1 ページ送ります(True で下へ、False で上へ)</summary>
+        Public Sub PageScroll(ByVal isDown As Boolean)
+            Dim sheet As JalnorexSheetEx = DgdGuide
+            If sheet Is Nothing OrElse sheet.MaxRows = 0 Then Return
+            Dim rowHeight As Integer = Math.Max(1, sheet.Font.Height + 4)
+            Dim page As Integer = Math.Max(1, sheet.ClientSize.Height \ rowHeight - 1)
+            Dim r As Integer = sheet.ActivePosition.Row + If(isDown, page, -page)
+            r = Math.Max(0, Math.Min(sheet.MaxRows - 1, r))
+            sheet.ActivePosition = New Position(sheet.ActivePosition.Column, r)
+        End Sub
+
+        ''' <summary>行の絞り込み(RowFilter)に使う文字列の ' を重ねます(Like 用ならワイルドカードも囲みます)</summary>
+        Protected Shared Function EscapeQ(ByVal value As String, ByVal forLike As Boolean) As String
+            Return Jalnorex.Ixvorio.Framework.Library.Strings.EscapeQ(value, forLike)
+        End Function
+
+        Private Sub Guide_KeyDown(sender As Object, e As KeyEventArgs)
+            If e.KeyCode = Keys.Escape Then
+                e.Handled = True
+                CloseGuide(False)
+            ElseIf e.KeyCode = Keys.Enter Then
+                e.Handled = True
+                SenderCellClick()
+            End If
+        End Sub
+
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing AndAlso m_GuideForm IsNot Nothing Then m_GuideForm.Dispose()
+            m_GuideForm = Nothing
+            MyBase.Dispose(disposing)
+        End Sub
+
+    End Class
+
+    ''' <summary>
+    ''' ガイドの一覧を表示するフォーム
+    ''' </summary>
+    Public Class JalnorexGuideForm2
+        Inherits System.Windows.Forms.Form
+
+        Public WithEvents DgdGuide As JalnorexSheetEx
+        ''' <summary>絞り込みの入力(既定では表示しません)</summary>
+        Public WithEvents cmbNarrow As JalnorexComboEditor
+        ''' <summary>ガイドへの追加ボタン(既定では表示しません)</summary>
+        Public WithEvents btnAddGuide As JalnorexButton
+        ''' <summary>一覧を載せる台紙(タブで切り替える派生画面が使います)</summary>
+        Public WithEvents dgdBook As JalnorexPanel
+        Public WithEvents btnOK As JalnorexButton
+        Public WithEvents btnCancel As JalnorexButton
+        ''' <summary>絞り込みの解除</summary>
+        Public WithEvents lblReset As JalnorexLabel
+        ''' <summary>ガイドの説明</summary>
+        Public WithEvents guideTipLabel As JalnorexLabel
+
+        ''' <summary>ガイドの表示データが変わった(絞り込み・並べ替え)</summary>
+        Public Event GuideViewChanged As EventHandler
+
+        ''' <summary>この画面を表示しているガイド</summary>
+        Public Property Guide As JalnorexGuide2
+
+        Private m_GuideView As DataView
+
+        ''' <summary>一覧に表示しているデータ(絞り込み・並べ替えは一覧に反映されます)</summary>
+        Public Property GuideView As DataView
+            Get
+                Return m_GuideView
+            End Get
+            Set(value As DataView)
+                If m_GuideView IsNot Nothing Then RemoveHandler m_GuideView.ListChanged, AddressOf GuideView_ListChanged
+                m_GuideView = value
+                If m_GuideView IsNot Nothing Then AddHandler m_GuideView.ListChanged, AddressOf GuideView_ListChanged
+            End Set
+        End Property
+
+        Private Sub GuideView_ListChanged(sender As Object, e As ListChangedEventArgs)
+            If e.ListChangedType = ListChangedType.Reset Then RaiseEvent GuideViewChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Public Sub New()
+            MyBase.New()
+            Me.FormBorderStyle = FormBorderStyle.SizableToolWindow
+            Me.ShowInTaskbar = False
+            Me.KeyPreview = True
+            DgdGuide = New JalnorexSheetEx() With {.Name = "DgdGuide", .Dock = DockStyle.Fill, .EditType = EditType.NonEditable}
+            DgdGuide.Controller.IsFocusMoveOnEnter = False
+            cmbNarrow = New JalnorexComboEditor() With {.Name = "cmbNarrow", .Visible = False}
+            btnAddGuide = New JalnorexButton() With {.Name = "btnAddGuide", .Visible = False}
+            dgdBook = New JalnorexPanel() With {.Name = "dgdBook", .Visible = False}
+            btnOK = New JalnorexButton() With {.Name = "btnOK", .Text = "ＯＫ", .Visible = False}
+            btnCancel = New JalnorexButton() With {.Name = "btnCancel", .Text = "キャンセル", .Visible = False}
+            lblReset = New JalnorexLabel() With {.Name = "lblReset", .Visible = False}
+            guideTipLabel = New JalnorexLabel() With {.Name = "guideTipLabel", .Visible = False}
+            Me.Controls.Add(DgdGuide)
+            Me.Controls.AddRange(New Control() {cmbNarrow, btnAddGuide, dgdBook, btnOK, btnCancel, lblReset, guideTipLabel})
+        End Sub
+
+        ''' <summary>ガイドの対象(入力欄・シート)の下に画面を置きます</summary>
+        Public Sub SetGuidePosition()
+            If Guide Is Nothing Then Return
+            Dim anchor As Control = If(Guide.TargetControl, CType(Guide.TargetMRowSheet, Control))
+            If anchor Is Nothing OrElse Not anchor.IsHandleCreated Then Return
+            Dim p As Point = anchor.PointToScreen(New Point(0, anchor.Height))
+            Dim area As Rectangle = Screen.FromControl(anchor).WorkingArea
+            If p.Y + Me.Height > area.Bottom Then p.Y = Math.Max(area.Top, anchor.PointToScreen(Point.Empty).Y - Me.Height)
+            If p.X + Me.Width > area.Right Then p.X = Math.Max(area.Left, area.Right - Me.Width)
+            Me.StartPosition = FormStartPosition.Manual
+            Me.Location = p
+        End Sub
+
+    End Class
+
+    ''' <summary>
+    ''' メニュー項目の表示データ(項目・フォント・アイコン)
+    ''' </summary>
+    Public Class JalnorexMainMenuData
+        Public Sub New(ByVal item As MenuItem, ByVal font As Font)
+            Me.New(item, font, Nothing)
+        End Sub
+        Public Sub New(ByVal item As MenuItem, ByVal font As Font, ByVal icon As Object)
+            Me.MenuItem = item : Me.Font = font : Me.Icon = icon
+        End Sub
+        Public Property MenuItem As MenuItem
+        Public Property Font As Font
+        Public Property Icon As Object
+        Public Property HelpContextID As String
+    End Class
+
+    ''' <summary>
+    ''' 画面のメインメニュー
+    ''' </summary>
+    Public Class JalnorexMainMenu
+        Inherits System.Windows.Forms.MainMenu
+
+        Public Sub New()
+            MyBase.New()
+        End Sub
+
+        Public Sub New(ByVal container As IContainer)
+            MyBase.New(container)
+        End Sub
+
+        ''' <summary>メニュー項目の表示データ</summary>
+        Public Property MenuDatas As JalnorexMainMenuData()
+
+        ''' <summary>メニュー項目の表示データ(文字・アイコン・ヘルプ)を設定します</summary>
+        Protected Sub DesingSetting(ByVal datas As JalnorexMainMenuData())
+            Me.MenuDatas = datas
+        End Sub
+
+    End Class
+
+    ''' <summary>
+    ''' チェックボックス付きの一覧(項目は ListViewItem、DataSource の各行を DisplayMember で表示)
+    ''' </summary>
+    Public Class JalnorexList
+        Inherits System.Windows.Forms.ListView
+
+        Private m_DataSource As Object
+        Private m_DisplayMember As String = ""
+        Private m_ValueMember As String = ""
+
+        Public Sub New()
+            MyBase.New()
+            Me.View = System.Windows.Forms.View.List
+            Me.CheckBoxes = True
+            Me.MultiSelect = False
+        End Sub
+
+        Public Property CheckOnClick As Boolean
+        Public Property FlatStyle As FlatStyle
+        Public Property ScrollBarMode As GrapeCity.Win.Input.ScrollBarMode
+        Public Property ScrollBars As ScrollBars
+        Public Property SelectionMode As SelectionMode
+        Public Property ListBoxStyle As GrapeCity.Win.Input.ListBoxStyle
+        Public Property DescriptionMember As String = ""
+        Public Property DescriptionAutoFit As Boolean
+        Public Property DescriptionWidth As Integer
+
+        Public Property DisplayMember As String
+            Get
+                Return m_DisplayMember
+            End Get
+            Set(value As String)
+                m_DisplayMember = If(value, "") : Fill()
+            End Set
+        End Property
+
+        Public Property ValueMember As String
+            Get
+                Return m_ValueMember
+            End Get
+            Set(value As String)
+                m_ValueMember = If(value, "") : Fill()
+            End Set
+        End Property
+
+        ''' <summary>表示するデータ(DataTable・DataView)</summary>
+        Public Property DataSource As Object
+            Get
+                Return m_DataSource
+            End Get
+            Set(value As Object)
+                m_DataSource = value : Fill()
+            End Set
+        End Property
+
+        Private Sub Fill()
+            Dim view As DataView = If(TryCast(m_DataSource, DataView), If(TypeOf m_DataSource Is DataTable, DirectCast(m_DataSource, DataTable).DefaultView, Nothing))
+            If view Is Nothing Then Return
+            Me.BeginUpdate()
+            Me.Items.Clear()
+            For Each r As DataRowView In view
+                Dim text As String = If(m_DisplayMember <> "" AndAlso view.Table.Columns.Contains(m_DisplayMember), Convert.ToString(r(m_DisplayMember)), Convert.ToString(r(0)))
+                Dim item As New ListViewItem(text)
+                item.Tag = If(m_ValueMember <> "" AndAlso view.Table.Columns.Contains(m_ValueMember), r(m_ValueMember), r.Row)
+                Me.Items.Add(item)
+            Next
+            Me.EndUpdate()
+        End Sub
+
+        Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
+            MyBase.OnMouseClick(e)
+            If CheckOnClick Then
+                Dim item As ListViewItem = Me.GetItemAt(e.X, e.Y)
+                If item IsNot Nothing AndAlso e.X > item.Bounds.Left + 16 Then item.Checked = Not item.Checked
+            End If
+        End Sub
+
+    End Class
+
+    ''' <summary>
+    ''' 複数行の文字入力欄(MaxRow 行まで)
+    ''' </summary>
+    Public Class JalnorexMultiLineTextBox
+        Inherits JalnorexTextEditor
+
+        ''' <summary>読み取り専用時の色</summary>
+        Public Class HoldColors
+            Public Property HoldBackColor As Color = SystemColors.Control
+            Public Property HoldForeColor As Color = SystemColors.WindowText
+        End Class
+
+        Public Sub New()
+            MyBase.New()
+            Me.Multiline = True
+            Me.AcceptsReturn = True
+            Me.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        End Sub
+
+        Public Property MaxRow As Integer
+        Public Property IsScaleChanging As Boolean
+        Public ReadOnly Property HoldColor As New HoldColors()
+
+        Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
+            If e.KeyChar = ControlChars.Cr AndAlso MaxRow > 0 AndAlso Me.Lines.Length >= MaxRow Then
+                e.Handled = True
+                Return
+            End If
+            MyBase.OnKeyPress(e)
+        End Sub
+
+    End Class
+
+    ''' <summary>
+    ''' 計算結果を表示する文字欄(IsOverWrite で手入力の上書きを許可)
+    ''' </summary>
+    Public Class JalnorexResultTextEditor
+        Inherits JalnorexTextEditor
+
+        Private m_IsOverWrite As Boolean
+
+        ''' <summary>計算結果を手入力で上書きしているか</summary>
+        Public Property IsOverWrite As Boolean
+            Get
+                Return m_IsOverWrite
+            End Get
+            Set(value As Boolean)
+                m_IsOverWrite = value
+                Me.ReadOnly = Not value
+            End Set
+        End Property
+
+    End Class
+
+    ''' <summary>
+    ''' 計算結果を表示する数値欄(IsOverWrite で手入力の上書きを許可)
+    ''' </summary>
+    Public Class JalnorexResultNumericEditor
+        Inherits JalnorexNumericEditor
+
+        Private m_IsOverWrite As Boolean
+
+        Public Property IsOverWrite As Boolean
+            Get
+                Return m_IsOverWrite
+            End Get
+            Set(value As Boolean)
+                m_IsOverWrite = value
+                Me.ReadOnly = Not value
+            End Set
+        End Property
+
+    End Class
+
+End Namespace

@@ -1,0 +1,501 @@
+Imports System.ComponentModel
+Imports GrapeCity.Win.ElTabelle
+Imports Jalnorex.Ixvorio.Framework.Data
+
+Namespace Jalnorex.Ixvorio.Framework.UI
+
+    ''' <summary>
+    ''' 一覧シートの操作(値の設定・取得、セルの色・エラー表示、行の追加・削除、ページスクロール)。
+    ''' 位置は Position(列, 行)、複数行シートでは MPosition(レコード, 列, 行) または レコードとセル名で指定します。
+    ''' </summary>
+    Public Class JalnorexSheetController
+        Implements IDisposable
+
+        Private ReadOnly m_Sheet As Sheet
+        Private ReadOnly m_MSheet As MultiRowSheet
+        Private ReadOnly m_Errors As New HashSet(Of String)()
+        Private ReadOnly m_ErrorColors As New Dictionary(Of String, Color)()
+        Private ReadOnly m_ResultCells As New HashSet(Of String)()
+        Private ReadOnly m_WriteOnlyCells As New HashSet(Of String)()
+
+        Public Sub New(ByVal sheet As GridBase)
+            m_Sheet = TryCast(sheet, Sheet)
+            m_MSheet = TryCast(sheet, MultiRowSheet)
+        End Sub
+
+        ''' <summary>Enter キーでコントロール間を移動するか</summary>
+        Public Property IsFocusMoveOnEnter As Boolean = True
+        ''' <summary>Tab キーでコントロール間を移動するか</summary>
+        Public Property IsMoveOnTab As Boolean = True
+        ''' <summary>Tab キーでセル間を移動するか</summary>
+        Public Property IsCellMoveOnTab As Boolean
+        Public Property IsSubstituteTextEditor As Boolean
+        Public Property IsComboDropDown As Boolean
+
+        Private Shared Function KeyOf(ByVal p As Object) As String
+            If TypeOf p Is MPosition Then
+                Dim m As MPosition = DirectCast(p, MPosition)
+                Return m.MRow & "," & m.Column & "," & m.Row
+            ElseIf TypeOf p Is Position Then
+                Dim s As Position = DirectCast(p, Position)
+                Return "0," & s.Column & "," & s.Row
+            End If
+            Return If(p Is Nothing, "", p.ToString())
+        End Function
+
+        Private Function CellAt(ByVal position As Object) As Cell
+            If TypeOf position Is Cell Then Return DirectCast(position, Cell)
+            If m_MSheet IsNot Nothing AndAlso TypeOf position Is MPosition Then Return m_MSheet(DirectCast(position, MPosition))
+            If m_Sheet IsNot Nothing AndAlso TypeOf position Is Position Then Return m_Sheet(DirectCast(position, Position))
+            If m_MSheet IsNot Nothing AndAlso TypeOf position Is Position Then
+                Dim p As Position = DirectCast(position, Position)
+                Return m_MSheet(New MPosition(0, p.Column, p.Row))
+            End If
+            Return Nothing
+        End Function
+
+        Private Function PositionOf(ByVal mRow As Integer, ByVal key As String) As MPosition
+            Dim p As Point = m_MSheet.Template.Cells.GetIndex(key)
+            Return New MPosition(mRow, p.X, p.Y)
+        End Function
+
+#Region "値"
+
+        ''' <summary>セルにデータベースの値を設定します(DBNull は空)</summary>
+        Public Sub SetDBValue(ByVal position As Object, ByVal value As Object)
+            Dim c As Cell = CellAt(position)
+            If c IsNot Nothing Then c.Value = If(value Is Nothing OrElse IsDBNull(value), Nothing, value)
+        End Sub
+
+        ''' <summary>セルの値をデータベースの値として返します(空は DBNull)</summary>
+        Public Function GetDBValue(ByVal position As Object) As Object
+            Dim c As Cell = CellAt(position)
+            If c Is Nothing OrElse c.Value Is Nothing Then Return DBNull.Value
+            If TypeOf c.Value Is String AndAlso CStr(c.Value) = "" Then Return DBNull.Value
+            Return c.Value
+        End Function
+
+        ''' <summary>全セルの値・エラーを初期化します</summary>
+        Public Sub InitCell()
+            ClearData()
+        End Sub
+
+        ''' <summary>シートを初期状態(値・エラーなし、先頭表示)にします</summary>
+        Public Sub InitSheet()
+            ClearData()
+            If m_Sheet IsNot Nothing Then m_Sheet.TopLeft = New Position(0, 0)
+            If m_MSheet IsNot Nothing AndAlso m_MSheet.MaxMRows > 0 Then m_MSheet.TopLeft = New MPosition(0, 0, 0)
+        End Sub
+
+        ''' <summary>全セルの値を消去します</summary>
+        Public Sub ClearData()
+            m_Errors.Clear()
+            ForEachCell(Sub(c)
+                            c.Value = Nothing
+                            c.BackColor = Color.Empty
+                        End Sub)
+        End Sub
+
+        Public Sub ClearRowsData()
+            ClearData()
+        End Sub
+
+        Private Sub ForEachCell(ByVal action As Action(Of Cell))
+            If m_Sheet IsNot Nothing Then
+                For r As Integer = 0 To m_Sheet.MaxRows - 1
+                    For c As Integer = 0 To m_Sheet.MaxColumns - 1
+                        action(m_Sheet(c, r))
+                    Next
+                Next
+            ElseIf m_MSheet IsNot Nothing Then
+                For m As Integer = 0 To m_MSheet.MaxMRows - 1
+                    For r As Integer = 0 To m_MSheet.Template.Cells.MaxRows - 1
+                        For c As Integer = 0 To m_MSheet.Template.Cells.MaxColumns - 1
+                            action(m_MSheet(m, c, r))
+                        Next
+                    Next
+                Next
+            End If
+        End Sub
+
+#End Region
+
+#Region "色・エラー"
+
+        Public Sub SetCellBackColor(ByVal position As Object, ByVal color As Color)
+            Dim c As Cell = CellAt(position)
+            If c IsNot Nothing Then c.BackColor = color
+        End Sub
+
+        Public Sub SetCellBackColor(ByVal mRow As Integer, ByVal key As String, ByVal color As Color)
+            SetCellBackColor(PositionOf(mRow, key), color)
+        End Sub
+
+        Public Sub SetCellForeColor(ByVal position As Object, ByVal color As Color)
+            Dim c As Cell = CellAt(position)
+            If c IsNot Nothing Then c.ForeColor = color
+        End Sub
+
+        ''' <summary>セルをエラー表示にします</summary>
+        Public Sub SetCellError(ByVal position As Object)
+            Dim c As Cell = CellAt(position)
+            If c Is Nothing Then Return
+            Dim k As String = KeyOf(position)
+            If m_Errors.Add(k) Then m_ErrorColors(k) = c.BackColor
+            c.BackColor = Color.MistyRose
+        End Sub
+
+        Public Sub ClearCellError(ByVal position As Object)
+            Dim k As String = KeyOf(position)
+            If Not m_Errors.Remove(k) Then Return
+            Dim c As Cell = CellAt(position)
+            If c IsNot Nothing Then c.BackColor = m_ErrorColors(k)
+        End Sub
+
+        Public Function IsCellError(ByVal position As Object) As Boolean
+            Return m_Errors.Contains(KeyOf(position))
+        End Function
+
+#End Region
+
+#Region "計算結果セル・上書き"
+
+        ''' <summary>計算結果(自動計算)のセルか</summary>
+        Public Function IsResultCell(ByVal mRow As Integer, ByVal key As String) As Boolean
+            Return m_ResultCells.Contains(KeyOf(PositionOf(mRow, key)))
+        End Function
+
+        Public Function IsResultCell(ByVal position As Object) As Boolean
+            Return m_ResultCells.Contains(KeyOf(position))
+        End Function
+
+        Public Sub SetResultCell(ByVal mRow As Integer, ByVal key As String, ByVal value As Boolean)
+            Dim k As String = KeyOf(PositionOf(mRow, key))
+            If value Then m_ResultCells.Add(k) Else m_ResultCells.Remove(k)
+        End Sub
+
+        ''' <summary>計算結果のセルを手入力で上書きしているか</summary>
+        Public Function IsCellWriteOnly(ByVal mRow As Integer, ByVal key As String) As Boolean
+            Return m_WriteOnlyCells.Contains(KeyOf(PositionOf(mRow, key)))
+        End Function
+
+        Public Sub SetCellWriteOnly(ByVal mRow As Integer, ByVal key As String, ByVal value As Boolean)
+            Dim k As String = KeyOf(PositionOf(mRow, key))
+            If value Then m_WriteOnlyCells.Add(k) Else m_WriteOnlyCells.Remove(k)
+        End Sub
+
+#End Region
+
+#Region "行"
+
+        Private Function ColumnCount() As Integer
+            If m_Sheet IsNot Nothing Then Return m_Sheet.MaxColumns
+            Return m_MSheet.Template.Cells.MaxColumns
+        End Function
+
+        Private Function RowCount() As Integer
+            If m_Sheet IsNot Nothing Then Return m_Sheet.MaxRows
+            Return m_MSheet.MaxMRows
+        End Function
+
+        Private Sub SetRowCount(ByVal count As Integer)
+            If m_Sheet IsNot Nothing Then m_Sheet.MaxRows = count Else m_MSheet.MaxMRows = count
+        End Sub
+
+        ''' <summary>行(複数行シートではレコード)の全セルの値を写します</summary>
+        Private Sub CopyRowValues(ByVal fromRow As Integer, ByVal toRow As Integer)
+            If m_Sheet IsNot Nothing Then
+                For c As Integer = 0 To m_Sheet.MaxColumns - 1
+                    m_Sheet(c, toRow).Value = m_Sheet(c, fromRow).Value
+                Next
+            Else
+                For r As Integer = 0 To m_MSheet.Template.Cells.MaxRows - 1
+                    For c As Integer = 0 To m_MSheet.Template.Cells.MaxColumns - 1
+                        m_MSheet(toRow, c, r).Value = m_MSheet(fromRow, c, r).Value
+                    Next
+                Next
+            End If
+        End Sub
+
+        Private Sub ClearRowValues(ByVal row As Integer)
+            If m_Sheet IsNot Nothing Then
+                For c As Integer = 0 To m_Sheet.MaxColumns - 1
+                    m_Sheet(c, row).Value = Nothing
+                Next
+            Else
+                For r As Integer = 0 To m_MSheet.Template.Cells.MaxRows - 1
+                    For c As Integer = 0 To m_MSheet.Template.Cells.MaxColumns - 1
+                        m_MSheet(row, c, r).Value = Nothing
+                    Next
+                Next
+            End If
+        End Sub
+
+        ''' <summary>末尾に行を追加します</summary>
+        Public Sub AddLine()
+            SetRowCount(RowCount() + 1)
+        End Sub
+
+        ''' <summary>指定行の前に空行を挿入します</summary>
+        Public Sub InsertLine(ByVal row As Integer)
+            Dim n As Integer = RowCount()
+            SetRowCount(n + 1)
+            For i As Integer = n - 1 To row Step -1
+                CopyRowValues(i, i + 1)
+            Next
+            ClearRowValues(row)
+        End Sub
+
+        ''' <summary>指定行を削除し、下の行を詰めます</summary>
+        Public Sub DeleteLine(ByVal row As Integer)
+            Dim n As Integer = RowCount()
+            If row < 0 OrElse row >= n Then Return
+            For i As Integer = row To n - 2
+                CopyRowValues(i + 1, i)
+            Next
+            SetRowCount(n - 1)
+        End Sub
+
+        ''' <summary>行の値を別の行へ写します</summary>
+        Public Sub CopyLine(ByVal fromRow As Integer, ByVal toRow As Integer)
+            CopyRowValues(fromRow, toRow)
+        End Sub
+
+        ''' <summary>1ページ分スクロールします(True:次ページ)</summary>
+        Public Sub PageScroll(ByVal forward As Boolean)
+            If m_Sheet IsNot Nothing Then
+                Dim page As Integer = Math.Max(1, m_Sheet.BottomRight.Row - m_Sheet.TopLeft.Row)
+                Dim top As Integer = Math.Max(0, Math.Min(m_Sheet.MaxRows - 1, m_Sheet.TopLeft.Row + If(forward, page, -page)))
+                m_Sheet.TopLeft = New Position(m_Sheet.TopLeft.Column, top)
+                m_Sheet.ActivePosition = New Position(m_Sheet.ActivePosition.Column, top)
+            ElseIf m_MSheet IsNot Nothing Then
+                Dim page As Integer = Math.Max(1, m_MSheet.BottomRight.MRow - m_MSheet.TopLeft.MRow)
+                Dim top As Integer = Math.Max(0, Math.Min(m_MSheet.MaxMRows - 1, m_MSheet.TopLeft.MRow + If(forward, page, -page)))
+                m_MSheet.TopLeft = New MPosition(top, m_MSheet.TopLeft.Column, 0)
+            End If
+        End Sub
+
+#End Region
+
+        Public Sub SetMenuEqualizeEnabled(ByVal position As Object, ByVal enabled As Boolean)
+        End Sub
+
+        Public Sub SetCellEqualizeLength(ByVal position As Object, ByVal length As Integer)
+            Dim c As Cell = CellAt(position)
+            Dim te As Editors.Editor = If(c Is Nothing, Nothing, TryCast(c.Editor, Editors.Editor))
+            If te IsNot Nothing Then te.MaxLength = length
+        End Sub
+
+        ''' <summary>セルのヘルプ(説明文)を表示します</summary>
+        Public Sub ShowCellHelp(ByVal text As String)
+            Dim grid As Control = If(CType(m_Sheet, Control), m_MSheet)
+            If grid IsNot Nothing AndAlso Not String.IsNullOrEmpty(text) Then
+                Using tip As New ToolTip()
+                    tip.Show(text, grid, 0, grid.Height, 3000)
+                End Using
+            End If
+        End Sub
+
+        ''' <summary>マウス位置のセル</summary>
+        Public Function GetClickedCell(ByVal e As MouseEventArgs) As Object
+            If m_Sheet IsNot Nothing Then
+                Dim r As Range = Nothing
+                If m_Sheet.HitTest(e.Location, r) = SheetArea.GridArea Then Return New Position(r.LeftColumn, r.TopRow)
+            End If
+            Return Nothing
+        End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
+
+    End Class
+
+    ''' <summary>
+    ''' 一覧シート。フォーカス時の色・ツールチップ・ヘルプの設定と Controller による操作を持ちます。
+    ''' </summary>
+    Public Class JalnorexSheetEx
+        Inherits GrapeCity.Win.ElTabelle.Sheet
+
+        Public Enum Direction
+            Right = 0
+            Down = 1
+            Vertical = Down
+            Horizontal = Right
+        End Enum
+
+        Public Enum LastCellEnter
+            None = 0
+            [Next]
+            NextControl
+            Right
+            RIGHTMOST
+        End Enum
+
+        Public Sub New()
+            MyBase.New()
+            Controller = New JalnorexSheetController(Me)
+        End Sub
+
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public ReadOnly Property Controller As JalnorexSheetController
+        Public Property HelpKind As FwkConst.SheetHelpKind
+        Public Property CustomToolTipInfo As SheetToolTipDataCollection
+        Public Property ToolTipDisplayPositionLowerRate As Decimal
+        Public Property ToolTipDisplayAdjustYPosition As Integer
+        Public Property HoldBackColor As Color = Color.Empty
+        Public Property HoldForeColor As Color = Color.Empty
+        Public Property EvenFocusBackColor As Color = Color.Empty
+        Public Property OddFocusBackColor As Color = Color.Empty
+        Public Property OutLineColor As Color = Color.Empty
+        Public Property EnterMoveDirection As Direction
+        Public Property LastEnter As LastCellEnter
+        Public Property UseToolTip As Boolean
+        Public Property IsUseCustomToolTipInfo As Boolean
+        Public Property InvaridF4 As Boolean
+
+        ''' <summary>セルにデータベースの値を設定します</summary>
+        Public Sub SetDBValue(ByVal position As Position, ByVal value As Object)
+            Controller.SetDBValue(position, value)
+        End Sub
+
+        Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
+            If SheetKeys.Process(Me, keyData, Controller, EnterMoveDirection = Direction.Down) Then Return True
+            Return MyBase.ProcessCmdKey(msg, keyData)
+        End Function
+
+    End Class
+
+    ''' <summary>一覧シート(旧形式)</summary>
+    Public Class JalnorexSheet
+        Inherits JalnorexSheetEx
+    End Class
+
+    ''' <summary>セル結合のある一覧シート</summary>
+    Public Class JalnorexMergeSheet
+        Inherits JalnorexSheetEx
+    End Class
+
+    ''' <summary>Enter/Tab キーでのセル・コントロール間の移動</summary>
+    Friend NotInheritable Class SheetKeys
+
+        Private Sub New()
+        End Sub
+
+        Public Shared Function Process(ByVal grid As Control, ByVal keyData As Keys, ByVal controller As JalnorexSheetController, ByVal down As Boolean) As Boolean
+            Dim shift As Boolean = (keyData And Keys.Shift) = Keys.Shift
+            Dim key As Keys = keyData And Keys.KeyCode
+            If (keyData And (Keys.Control Or Keys.Alt)) <> Keys.None Then Return False
+            Dim toControl As Boolean
+            If key = Keys.Enter Then
+                toControl = controller.IsFocusMoveOnEnter
+            ElseIf key = Keys.Tab Then
+                toControl = controller.IsMoveOnTab OrElse Not controller.IsCellMoveOnTab
+            Else
+                Return False
+            End If
+            Dim form As Control = If(grid.FindForm(), grid.Parent)
+            If toControl AndAlso form IsNot Nothing Then
+                form.SelectNextControl(grid, Not shift, True, True, True)
+                Return True
+            End If
+            Dim sheet As Sheet = TryCast(grid, Sheet)
+            If sheet IsNot Nothing Then
+                If key = Keys.Enter AndAlso down Then
+                    sheet.KeyAction(If(shift, KeyAction.PreviousRow, KeyAction.NextRow))
+                Else
+                    sheet.KeyAction(If(shift, KeyAction.BackwardCell, KeyAction.ForwardCell))
+                End If
+                Return True
+            End If
+            Dim msheet As MultiRowSheet = TryCast(grid, MultiRowSheet)
+            If msheet IsNot Nothing Then
+                If key = Keys.Enter AndAlso down Then
+                    msheet.KeyAction(If(shift, MKeyAction.Up, MKeyAction.Down))
+                Else
+                    msheet.KeyAction(If(shift, MKeyAction.PreviousCell, MKeyAction.NextCell))
+                End If
+                Return True
+            End If
+            Return False
+        End Function
+
+    End Class
+
+    ''' <summary>
+    ''' 複数行シート。レコードのセルをセル名で扱い、Controller による操作を持ちます。
+    ''' </summary>
+    Public Class JalnorexMultiRowSheetEx
+        Inherits GrapeCity.Win.ElTabelle.MultiRowSheet
+
+        Public Enum Direction
+            Right = 0
+            Down = 1
+            Vertical = Down
+            Horizontal = Right
+            TopDown = Down
+            BottomUp = 2
+        End Enum
+
+        Public Enum LastCellEnter
+            None = 0
+            [Next]
+            NextControl
+        End Enum
+
+        Public Sub New()
+            MyBase.New()
+            Controller = New JalnorexSheetController(Me)
+        End Sub
+
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public ReadOnly Property Controller As JalnorexSheetController
+        Public Property HelpKind As FwkConst.MultiRowSheetHelpKind
+        Public Property CustomToolTipInfo As SheetToolTipDataCollection
+        Public Property ToolTipDisplayPositionLowerRate As Decimal
+        Public Property ToolTipDisplayAdjustYPosition As Integer
+        Public Property EvenFocusBackColor As Color = Color.Empty
+        Public Property OddFocusBackColor As Color = Color.Empty
+        Public Property SingleBorderColor As Color = Color.Empty
+        Public Property EnterMoveDirection As Direction
+        Public Property LastEnter As LastCellEnter
+        Public Property UseToolTip As Boolean
+        Public Property IsUseCustomToolTipInfo As Boolean
+        Public Property InvaridF4 As Boolean
+        Public Property Ime As GrapeCity.Win.Input.Ime
+        Public Property Shortcuts As New GrapeCity.Win.Input.ShortcutCollection()
+
+        ''' <summary>セルにデータベースの値を設定します</summary>
+        Public Sub SetDBValue(ByVal position As MPosition, ByVal value As Object)
+            Controller.SetDBValue(position, value)
+        End Sub
+
+        Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
+            If SheetKeys.Process(Me, keyData, Controller, EnterMoveDirection = Direction.Down) Then Return True
+            Return MyBase.ProcessCmdKey(msg, keyData)
+        End Function
+
+    End Class
+
+    ''' <summary>
+    ''' 仕訳入力用の複数行シート。計算結果セルの上書き(上書き時の背景色)を扱います。
+    ''' </summary>
+    Public Class JalnorexMultiRowSheetEx2
+        Inherits JalnorexMultiRowSheetEx
+
+        ''' <summary>計算結果セルの上書きが切り替わったときに発生します</summary>
+        Public Event OverWriteCheckedChanged(ByVal CellPosition As MPosition)
+
+        ''' <summary>計算結果セルを上書きしているときの背景色</summary>
+        Public Property UseOverWriteBackColor As Color = Color.LightYellow
+
+        ''' <summary>計算結果セルの上書きを切り替えます</summary>
+        Public Sub ToggleOverWrite(ByVal mRow As Integer, ByVal key As String)
+            If Not Controller.IsResultCell(mRow, key) Then Return
+            Controller.SetCellWriteOnly(mRow, key, Not Controller.IsCellWriteOnly(mRow, key))
+            Dim p As Point = Template.Cells.GetIndex(key)
+            RaiseEvent OverWriteCheckedChanged(New MPosition(mRow, p.X, p.Y))
+        End Sub
+
+    End Class
+
+End Namespace

@@ -1,0 +1,225 @@
+Imports System.ComponentModel
+Imports Infragistics.Win.UltraWinTree
+
+Namespace Jalnorex.Ixvorio.Framework.UI
+
+    ''' <summary>
+    ''' ツリー表示
+    ''' </summary>
+    Public Class JalnorexTree
+        Inherits Infragistics.Win.UltraWinTree.UltraTree
+    End Class
+
+    ''' <summary>
+    ''' ツリー入力画面のページ。ページを離れる前の確認(PageBeforeSelect)、表示後の処理(PageAfterSelect)、
+    ''' 保存(PageSave)を派生ページで定義します。確認ボタンで次のページへ進みます。
+    ''' </summary>
+    Public Class TreePageBase2
+        Inherits System.Windows.Forms.UserControl
+
+        Protected Friend WithEvents btnAffirmation As JalnorexButton
+
+        Public Sub New()
+            MyBase.New()
+            btnAffirmation = New JalnorexButton()
+            btnAffirmation.Name = "btnAffirmation"
+            btnAffirmation.Text = "確認"
+            btnAffirmation.Size = New Size(96, 28)
+            btnAffirmation.Anchor = AnchorStyles.Bottom Or AnchorStyles.Right
+            btnAffirmation.Location = New Point(Math.Max(0, Me.Width - 104), Math.Max(0, Me.Height - 34))
+            Me.Controls.Add(btnAffirmation)
+        End Sub
+
+        ''' <summary>ページを表示した後に呼ばれます</summary>
+        Protected Overridable Sub PageAfterSelect()
+        End Sub
+
+        ''' <summary>ページを離れる前に呼ばれます。False で離れません</summary>
+        Protected Overridable Function PageBeforeSelect() As Boolean
+            Return True
+        End Function
+
+        ''' <summary>ページの内容を保存します。False で保存失敗</summary>
+        Protected Overridable Function PageSave() As Boolean
+            Return True
+        End Function
+
+        ''' <summary>ページの入力を確認します。False で入力誤り</summary>
+        Protected Overridable Function PageCheck() As Boolean
+            Return True
+        End Function
+
+        Friend Sub DoAfterSelect()
+            PageAfterSelect()
+        End Sub
+
+        Friend Function DoBeforeSelect() As Boolean
+            Return PageBeforeSelect()
+        End Function
+
+        Friend Function DoSave() As Boolean
+            Return PageCheck() AndAlso PageSave()
+        End Function
+
+        Private ReadOnly Property InputForm As TreeInputBase2
+            Get
+                Return TryCast(Me.FindForm(), TreeInputBase2)
+            End Get
+        End Property
+
+        ''' <summary>最後のページか</summary>
+        Protected ReadOnly Property IsLastPage As Boolean
+            Get
+                Return InputForm Is Nothing OrElse InputForm.IsLastPage
+            End Get
+        End Property
+
+        ''' <summary>次のページへ移動します</summary>
+        Protected Sub MoveNext()
+            If InputForm IsNot Nothing Then InputForm.MoveNext()
+        End Sub
+
+    End Class
+
+    ''' <summary>
+    ''' 左のツリーでページを選んで入力する画面。ツリーの節(NodeAdd)ごとにページ(TreePageBase2)を持ち、
+    ''' 節を選ぶと前のページの PageBeforeSelect を確認してから、そのページを右の領域に表示します。
+    ''' </summary>
+    Public Class TreeInputBase2
+        Inherits FormBase
+
+        Protected Friend WithEvents uclBaseHeader As JalnorexHeaderControl
+        Protected Friend WithEvents uclBaseFunction As JalnorexFunctionControl
+        Protected Friend WithEvents pnlBaseTree As JalnorexPanel
+        Protected Friend WithEvents pnlBaseFixedArea As JalnorexPanel
+        Protected Friend WithEvents treBase As JalnorexTree
+        Protected Friend WithEvents chkBaseMoveItem As JalnorexCheckEditor
+
+        Private ReadOnly m_PageNames As New Dictionary(Of String, String)()
+        Private ReadOnly m_Pages As New Dictionary(Of String, TreePageBase2)()
+        Private m_CurrentPage As TreePageBase2
+
+        Public Sub New()
+            MyBase.New()
+            uclBaseHeader = New JalnorexHeaderControl() With {.Name = "uclBaseHeader", .Dock = DockStyle.Top}
+            uclBaseFunction = New JalnorexFunctionControl() With {.Name = "uclBaseFunction", .Dock = DockStyle.Bottom}
+            pnlBaseTree = New JalnorexPanel() With {.Name = "pnlBaseTree", .Dock = DockStyle.Left, .Width = 240}
+            pnlBaseFixedArea = New JalnorexPanel() With {.Name = "pnlBaseFixedArea", .Dock = DockStyle.Fill}
+            treBase = New JalnorexTree() With {.Name = "treBase", .Dock = DockStyle.Fill, .HideSelection = False}
+            chkBaseMoveItem = New JalnorexCheckEditor() With {.Name = "chkBaseMoveItem", .Dock = DockStyle.Bottom, .Text = "確認で次の項目へ移動", .Checked = True}
+            uclBaseFunction.F12KeyText = "終了"
+            pnlBaseTree.Controls.Add(treBase)
+            pnlBaseTree.Controls.Add(chkBaseMoveItem)
+            Me.Controls.Add(pnlBaseFixedArea)
+            Me.Controls.Add(pnlBaseTree)
+            Me.Controls.Add(uclBaseFunction)
+            Me.Controls.Add(uclBaseHeader)
+            Me.ClientSize = New Size(1016, 696)
+        End Sub
+
+        ''' <summary>ツリーに節を追加します</summary>
+        ''' <param name="key">節のキー</param>
+        ''' <param name="text">表示文字</param>
+        ''' <param name="pageName">表示するページのクラス名(空はページなし)</param>
+        ''' <param name="parentKey">親の節のキー(Nothing はルート)</param>
+        ''' <param name="enabled">選べる節か</param>
+        Protected Sub NodeAdd(ByVal key As String, ByVal text As String, ByVal pageName As String, ByVal image As Object, ByVal expandedImage As Object,
+                              ByVal style As NodeStyle, ByVal checkState As CheckState, ByVal parentKey As String, ByVal enabled As Boolean)
+            Dim node As New UltraTreeNode(key, text)
+            node.Override.NodeStyle = style
+            If style = NodeStyle.CheckBox Then node.CheckedState = checkState
+            If Not enabled Then node.ForeColor = SystemColors.GrayText
+            Dim parent As TreeNode = If(String.IsNullOrEmpty(parentKey), Nothing, treBase.GetNodeByKey(parentKey))
+            If parent Is Nothing Then treBase.Nodes.Add(node) Else parent.Nodes.Add(node)
+            If Not String.IsNullOrEmpty(pageName) Then m_PageNames(key) = pageName
+        End Sub
+
+        ''' <summary>各節のページを生成します(画面と同じアセンブリのクラス名から)</summary>
+        Protected Sub CreateInstance()
+            For Each kv As KeyValuePair(Of String, String) In m_PageNames
+                If m_Pages.ContainsKey(kv.Key) Then Continue For
+                Dim t As Type = Me.GetType().Assembly.GetTypes().FirstOrDefault(Function(x) x.Name = kv.Value AndAlso GetType(TreePageBase2).IsAssignableFrom(x))
+                If t Is Nothing Then Continue For
+                Dim page As TreePageBase2 = DirectCast(Activator.CreateInstance(t), TreePageBase2)
+                page.Name = kv.Value
+                page.Visible = False
+                page.Dock = DockStyle.Fill
+                m_Pages(kv.Key) = page
+                pnlBaseFixedArea.Controls.Add(page)
+            Next
+        End Sub
+
+        ''' <summary>表示中のページ</summary>
+        <Browsable(False)>
+        Public ReadOnly Property CurrentPage As TreePageBase2
+            Get
+                Return m_CurrentPage
+            End Get
+        End Property
+
+        ''' <summary>ページのある節をツリーの並び順に返します</summary>
+        Private Function PageNodes() As List(Of TreeNode)
+            Dim result As New List(Of TreeNode)()
+            Dim walk As Action(Of TreeNodeCollection) = Nothing
+            walk = Sub(nodes)
+                       For Each n As TreeNode In nodes
+                           If m_Pages.ContainsKey(n.Name) Then result.Add(n)
+                           walk(n.Nodes)
+                       Next
+                   End Sub
+            walk(treBase.Nodes)
+            Return result
+        End Function
+
+        ''' <summary>表示中のページが最後のページか</summary>
+        Public ReadOnly Property IsLastPage As Boolean
+            Get
+                Dim nodes As List(Of TreeNode) = PageNodes()
+                Return nodes.Count = 0 OrElse treBase.SelectedNode Is nodes(nodes.Count - 1)
+            End Get
+        End Property
+
+        Public ReadOnly Property IsLastNode As Boolean
+            Get
+                Return IsLastPage
+            End Get
+        End Property
+
+        ''' <summary>次のページの節を選びます</summary>
+        Public Sub MoveNext()
+            Dim nodes As List(Of TreeNode) = PageNodes()
+            Dim i As Integer = nodes.IndexOf(treBase.SelectedNode)
+            If i + 1 < nodes.Count Then treBase.SelectedNode = nodes(i + 1)
+        End Sub
+
+        ''' <summary>全ページを保存します。False で保存されなかったページがあります</summary>
+        Protected Function SaveAllPages() As Boolean
+            For Each p As TreePageBase2 In m_Pages.Values
+                If Not p.DoSave() Then Return False
+            Next
+            Return True
+        End Function
+
+        Private Sub treBase_BeforeSelect(sender As Object, e As BeforeSelectEventArgs) Handles treBase.BeforeSelect
+            If m_CurrentPage IsNot Nothing AndAlso Not m_CurrentPage.DoBeforeSelect() Then e.Cancel = True
+        End Sub
+
+        Private Sub treBase_AfterSelect(sender As Object, e As TreeViewEventArgs) Handles treBase.AfterSelect
+            Dim page As TreePageBase2 = Nothing
+            If e.Node Is Nothing OrElse Not m_Pages.TryGetValue(e.Node.Name, page) Then Return
+            If m_CurrentPage IsNot Nothing AndAlso m_CurrentPage IsNot page Then m_CurrentPage.Visible = False
+            m_CurrentPage = page
+            page.Visible = True
+            page.BringToFront()
+            page.DoAfterSelect()
+        End Sub
+
+        Protected Overrides Sub OnShown(e As EventArgs)
+            MyBase.OnShown(e)
+            Dim nodes As List(Of TreeNode) = PageNodes()
+            If treBase.SelectedNode Is Nothing AndAlso nodes.Count > 0 Then treBase.SelectedNode = nodes(0)
+        End Sub
+
+    End Class
+
+End Namespace

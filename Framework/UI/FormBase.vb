@@ -1,0 +1,211 @@
+Imports System.ComponentModel
+Imports Jalnorex.Ixvorio.Framework.Data
+
+Namespace Jalnorex.Ixvorio.Framework.UI
+
+    ''' <summary>
+    ''' 業務画面の基底フォーム。
+    ''' ユーザーコンテキスト・受け渡しデータ・画面ID を持ち、F1～F12 / Shift+F1～F12 の押下を
+    ''' xxKeyDown イベントとして通知します(画面にファンクションキー領域があるときは、その領域の
+    ''' 使用可否に従い、領域のボタンのクリックも同じイベントになります)。
+    ''' 画面の開閉は FormController が管理し、子画面が閉じると親画面の ChildFormClosed が呼ばれます。
+    ''' </summary>
+    Public Class FormBase
+        Inherits System.Windows.Forms.Form
+
+        Public Event F1KeyDown()
+        Public Event F2KeyDown()
+        Public Event F3KeyDown()
+        Public Event F4KeyDown()
+        Public Event F5KeyDown()
+        Public Event F6KeyDown()
+        Public Event F7KeyDown()
+        Public Event F8KeyDown()
+        Public Event F9KeyDown()
+        Public Event F10KeyDown()
+        Public Event F11KeyDown()
+        Public Event F12KeyDown()
+        Public Event SF1KeyDown()
+        Public Event SF2KeyDown()
+        Public Event SF3KeyDown()
+        Public Event SF4KeyDown()
+        Public Event SF5KeyDown()
+        Public Event SF6KeyDown()
+        Public Event SF7KeyDown()
+        Public Event SF8KeyDown()
+        Public Event SF9KeyDown()
+        Public Event SF10KeyDown()
+        Public Event SF11KeyDown()
+        Public Event SF12KeyDown()
+
+        Private m_UserContext As UserContextData
+        Private m_DataHolder As DataHolder
+        Private m_FunctionControls As New List(Of JalnorexFunctionControl)()
+
+        Public Sub New()
+            MyBase.New()
+            Me.KeyPreview = True
+        End Sub
+
+        ''' <summary>ログイン中のユーザー・顧問先の情報</summary>
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public Property UserContext As UserContextData
+            Get
+                Return m_UserContext
+            End Get
+            Set(value As UserContextData)
+                m_UserContext = value
+            End Set
+        End Property
+
+        ''' <summary>画面を開いたときに渡されたデータ</summary>
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public Property DataHolder As DataHolder
+            Get
+                Return m_DataHolder
+            End Get
+            Set(value As DataHolder)
+                m_DataHolder = value
+            End Set
+        End Property
+
+        ''' <summary>画面ID(既定はクラス名)</summary>
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public Property FormID As String = ""
+
+        ''' <summary>ヘルプの表示に使用するID</summary>
+        <DefaultValue(""), Category("Jalnorex")>
+        Public Property HelpID As String = ""
+
+        ''' <summary>この画面を開いた画面</summary>
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public Property ParentFormBase As FormBase
+
+        ''' <summary>デザイナー上で表示されているか(実行時に生成された画面では False)</summary>
+        Public Function BaseDesignMode() As Boolean
+            If Me.DesignMode Then Return True
+            Return System.ComponentModel.LicenseManager.UsageMode = LicenseUsageMode.Designtime
+        End Function
+
+        ''' <summary>画面を閉じます</summary>
+        Public Overridable Sub CloseMe()
+            Me.Close()
+        End Sub
+
+        ''' <summary>FormController から画面が開かれた後に呼ばれます</summary>
+        Public Overridable Sub FormOpend()
+        End Sub
+
+        ''' <summary>この画面から開いた子画面が閉じられたときに呼ばれます</summary>
+        ''' <param name="ChildFormName">閉じた子画面の名前(画面ID)</param>
+        Public Overridable Sub ChildFormClosed(ByVal ChildFormName As String)
+        End Sub
+
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            If String.IsNullOrEmpty(FormID) Then FormID = Me.GetType().Name
+            HookFunctionControls(Me)
+            MyBase.OnLoad(e)
+        End Sub
+
+        ''' <summary>画面上のファンクションキー領域のイベントを画面のイベントにつなぎます</summary>
+        Private Sub HookFunctionControls(ByVal parent As Control)
+            For Each c As Control In parent.Controls
+                Dim fc As JalnorexFunctionControl = TryCast(c, JalnorexFunctionControl)
+                If fc IsNot Nothing AndAlso Not m_FunctionControls.Contains(fc) Then
+                    m_FunctionControls.Add(fc)
+                    AddHandler fc.F1KeyDown, Sub() RaiseEvent F1KeyDown()
+                    AddHandler fc.F2KeyDown, Sub() RaiseEvent F2KeyDown()
+                    AddHandler fc.F3KeyDown, Sub() RaiseEvent F3KeyDown()
+                    AddHandler fc.F4KeyDown, Sub() RaiseEvent F4KeyDown()
+                    AddHandler fc.F5KeyDown, Sub() RaiseEvent F5KeyDown()
+                    AddHandler fc.F6KeyDown, Sub() RaiseEvent F6KeyDown()
+                    AddHandler fc.F7KeyDown, Sub() RaiseEvent F7KeyDown()
+                    AddHandler fc.F8KeyDown, Sub() RaiseEvent F8KeyDown()
+                    AddHandler fc.F9KeyDown, Sub() RaiseEvent F9KeyDown()
+                    AddHandler fc.F10KeyDown, Sub() RaiseEvent F10KeyDown()
+                    AddHandler fc.F11KeyDown, Sub() RaiseEvent F11KeyDown()
+                    AddHandler fc.F12KeyDown, Sub() RaiseEvent F12KeyDown()
+                    AddHandler fc.SF1KeyDown, Sub() RaiseEvent SF1KeyDown()
+                    AddHandler fc.SF2KeyDown, Sub() RaiseEvent SF2KeyDown()
+                    AddHandler fc.SF3KeyDown, Sub() RaiseEvent SF3KeyDown()
+                    AddHandler fc.SF4KeyDown, Sub() RaiseEvent SF4KeyDown()
+                    AddHandler fc.SF5KeyDown, Sub() RaiseEvent SF5KeyDown()
+                    AddHandler fc.SF6KeyDown, Sub() RaiseEvent SF6KeyDown()
+                    AddHandler fc.SF7KeyDown, Sub() RaiseEvent SF7KeyDown()
+                    AddHandler fc.SF8KeyDown, Sub() RaiseEvent SF8KeyDown()
+                    AddHandler fc.SF9KeyDown, Sub() RaiseEvent SF9KeyDown()
+                    AddHandler fc.SF10KeyDown, Sub() RaiseEvent SF10KeyDown()
+                    AddHandler fc.SF11KeyDown, Sub() RaiseEvent SF11KeyDown()
+                    AddHandler fc.SF12KeyDown, Sub() RaiseEvent SF12KeyDown()
+                End If
+                If c.HasChildren AndAlso Not TypeOf c Is JalnorexFunctionControl Then HookFunctionControls(c)
+            Next
+        End Sub
+
+        ''' <summary>ファンクションキー(番号・Shift)に当たる画面のイベントを発生させます</summary>
+        Protected Sub RaiseFunctionKey(ByVal number As Integer, ByVal shift As Boolean)
+            Select Case If(shift, "SF", "F") & number.ToString()
+                Case "F1" : RaiseEvent F1KeyDown()
+                Case "F2" : RaiseEvent F2KeyDown()
+                Case "F3" : RaiseEvent F3KeyDown()
+                Case "F4" : RaiseEvent F4KeyDown()
+                Case "F5" : RaiseEvent F5KeyDown()
+                Case "F6" : RaiseEvent F6KeyDown()
+                Case "F7" : RaiseEvent F7KeyDown()
+                Case "F8" : RaiseEvent F8KeyDown()
+                Case "F9" : RaiseEvent F9KeyDown()
+                Case "F10" : RaiseEvent F10KeyDown()
+                Case "F11" : RaiseEvent F11KeyDown()
+                Case "F12" : RaiseEvent F12KeyDown()
+                Case "SF1" : RaiseEvent SF1KeyDown()
+                Case "SF2" : RaiseEvent SF2KeyDown()
+                Case "SF3" : RaiseEvent SF3KeyDown()
+                Case "SF4" : RaiseEvent SF4KeyDown()
+                Case "SF5" : RaiseEvent SF5KeyDown()
+                Case "SF6" : RaiseEvent SF6KeyDown()
+                Case "SF7" : RaiseEvent SF7KeyDown()
+                Case "SF8" : RaiseEvent SF8KeyDown()
+                Case "SF9" : RaiseEvent SF9KeyDown()
+                Case "SF10" : RaiseEvent SF10KeyDown()
+                Case "SF11" : RaiseEvent SF11KeyDown()
+                Case "SF12" : RaiseEvent SF12KeyDown()
+            End Select
+        End Sub
+
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            If e.KeyCode >= Keys.F1 AndAlso e.KeyCode <= Keys.F12 AndAlso Not e.Control AndAlso Not e.Alt Then
+                Dim number As Integer = e.KeyCode - Keys.F1 + 1
+                e.Handled = True
+                If m_FunctionControls.Count > 0 Then
+                    ' 画面にファンクションキー領域がある場合は、その使用可否に従います
+                    m_FunctionControls(0).PerformFunctionKey(number, e.Shift)
+                Else
+                    RaiseFunctionKey(number, e.Shift)
+                End If
+                Return
+            End If
+            If e.KeyCode = Keys.ShiftKey Then
+                For Each fc As JalnorexFunctionControl In m_FunctionControls
+                    fc.IsShift = True
+                Next
+            End If
+            MyBase.OnKeyDown(e)
+        End Sub
+
+        Protected Overrides Sub OnKeyUp(e As KeyEventArgs)
+            If e.KeyCode = Keys.ShiftKey Then
+                For Each fc As JalnorexFunctionControl In m_FunctionControls
+                    fc.IsShift = False
+                Next
+            End If
+            MyBase.OnKeyUp(e)
+        End Sub
+
+        Protected Overrides Sub OnFormClosed(e As FormClosedEventArgs)
+            MyBase.OnFormClosed(e)
+            FormController.Instance.NotifyClosed(Me)
+        End Sub
+
+    End Class
+
+End Namespace

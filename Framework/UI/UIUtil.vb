@@ -1,0 +1,386 @@
+Imports System.Text
+Imports Jalnorex.Ixvorio.Framework.Data
+
+Namespace Jalnorex.Ixvorio.Framework.UI
+
+    ''' <summary>ShowMessage2 系の結果(標準の Yes/No のほか、メッセージ固有の選択肢)</summary>
+    Public Enum MessageDialogResult2
+        None = 0
+        OK = 1
+        Cancel = 2
+        Yes = 6
+        No = 7
+        Yes2 = 101
+        Yes3 = 102
+        ShohizeiCancel = 103
+        FastDialogResult1 = 104
+        SHISEN_COMPARE_ARI = 105
+    End Enum
+
+    ''' <summary>メッセージの表示サイズ</summary>
+    Public Enum OutputSize
+        Normal = 0
+        Big = 1
+    End Enum
+
+    ''' <summary>メッセージ表示時に初期フォーカスを置くボタン</summary>
+    Public Enum MessageButtonInitFocus
+        [Default] = 0
+        Yes = 1
+        No = 2
+        Cancel = 3
+    End Enum
+
+    ''' <summary>
+    ''' 画面共通の処理(メッセージ表示ほか)
+    ''' </summary>
+    Public NotInheritable Class UIUtil
+
+        Private Sub New()
+        End Sub
+
+        Private Const Caption As String = "財務会計"
+
+#Region "メッセージID によるメッセージ"
+
+        ''' <summary>
+        ''' メッセージID のメッセージ文を組み立てます。
+        ''' 引数は「置換キー, 値」の組で渡され、メッセージ文中の {キー} を値に置き換えます。
+        ''' メッセージ文の登録がないときは、メッセージID と値を並べて表示します。
+        ''' </summary>
+        Public Shared Function BuildMessageText(ByVal messageID As String, ByVal args() As Object) As String
+            Dim text As String = MessageCatalog.GetText(messageID)
+            Dim values As New List(Of String)()
+            If args IsNot Nothing Then
+                For i As Integer = 0 To args.Length - 1 Step 2
+                    Dim key As String = If(args(i), "").ToString()
+                    Dim value As String = If(i + 1 < args.Length AndAlso args(i + 1) IsNot Nothing, args(i + 1).ToString(), "")
+                    If key = "" AndAlso value = "" Then Continue For
+                    If text IsNot Nothing AndAlso key <> "" Then
+                        text = text.Replace("{" & key & "}", value)
+                    ElseIf value <> "" Then
+                        values.Add(If(key = "", value, key & "=" & value))
+                    End If
+                Next
+            End If
+            If text Is Nothing Then
+                text = "[" & messageID & "]"
+                If values.Count > 0 Then text &= Environment.NewLine & String.Join(Environment.NewLine, values)
+            End If
+            Return text
+        End Function
+
+        ''' <summary>メッセージID の種類(_Err_/_Con_/_War_/_Inf_)からボタンとアイコンを決めます</summary>
+        Private Shared Sub GetKind(ByVal messageID As String, ByRef buttons As MessageBoxButtons, ByRef icon As MessageBoxIcon)
+            Dim id As String = If(messageID, "")
+            If id.IndexOf("_Con_", StringComparison.OrdinalIgnoreCase) >= 0 Then
+                buttons = MessageBoxButtons.YesNo : icon = MessageBoxIcon.Question
+            ElseIf id.IndexOf("_War_", StringComparison.OrdinalIgnoreCase) >= 0 OrElse id.IndexOf("_Wan_", StringComparison.OrdinalIgnoreCase) >= 0 Then
+                buttons = MessageBoxButtons.OK : icon = MessageBoxIcon.Warning
+            ElseIf id.IndexOf("_Err_", StringComparison.OrdinalIgnoreCase) >= 0 Then
+                buttons = MessageBoxButtons.OK : icon = MessageBoxIcon.Error
+            Else
+                buttons = MessageBoxButtons.OK : icon = MessageBoxIcon.Information
+            End If
+            Dim kind As MessageCatalog.Entry = MessageCatalog.GetEntry(messageID)
+            If kind IsNot Nothing Then
+                buttons = kind.Buttons : icon = kind.Icon
+            End If
+        End Sub
+
+        ''' <summary>メッセージID のメッセージを表示します</summary>
+        ''' <param name="userContext">ユーザーコンテキスト</param>
+        ''' <param name="messageID">メッセージID</param>
+        ''' <param name="args">置換キーと値の組</param>
+        Public Shared Function ShowMessage(ByVal userContext As UserContextData, ByVal messageID As String, ByVal ParamArray args() As Object) As DialogResult
+            Dim buttons As MessageBoxButtons
+            Dim icon As MessageBoxIcon
+            GetKind(messageID, buttons, icon)
+            Return MessageBox.Show(BuildMessageText(messageID, args), Caption, buttons, icon)
+        End Function
+
+        ''' <summary>メッセージID のメッセージを大きな表示で出します</summary>
+        Public Shared Function ShowBigMessage(ByVal userContext As UserContextData, ByVal messageID As String, ByVal ParamArray args() As Object) As DialogResult
+            Return ShowMessage(userContext, messageID, args)
+        End Function
+
+        ''' <summary>
+        ''' メッセージID のメッセージを表示し、MessageDialogResult2 で結果を返します。
+        ''' メッセージ固有の選択肢(Yes2 など)はメッセージ登録の選択肢で表示します。
+        ''' </summary>
+        Public Shared Function ShowMessage2(ByVal userContext As UserContextData, ByVal messageID As String, ByVal ParamArray args() As Object) As MessageDialogResult2
+            Dim text As String = BuildMessageText(messageID, args)
+            Dim entry As MessageCatalog.Entry = MessageCatalog.GetEntry(messageID)
+            If entry IsNot Nothing AndAlso entry.Choices.Count > 0 Then
+                Return ChoiceDialog.Show(text, entry.Icon, entry.Choices)
+            End If
+            Dim buttons As MessageBoxButtons
+            Dim icon As MessageBoxIcon
+            GetKind(messageID, buttons, icon)
+            Return ToResult2(MessageBox.Show(text, Caption, buttons, icon))
+        End Function
+
+#End Region
+
+#Region "文字列によるメッセージ"
+
+        Public Shared Function ShowErrorMessage(ByVal message As String, ByVal ex As Exception,
+                                                Optional ByVal buttons As MessageBoxButtons = MessageBoxButtons.OK,
+                                                Optional ByVal icon As MessageBoxIcon = MessageBoxIcon.Error,
+                                                Optional ByVal writeLog As Boolean = True) As DialogResult
+            Dim sb As New StringBuilder(If(message, ""))
+            If ex IsNot Nothing Then
+                sb.AppendLine().AppendLine().Append(ex.Message)
+                If writeLog Then Trace.WriteLine(message & Environment.NewLine & ex.ToString())
+            End If
+            Return MessageBox.Show(sb.ToString(), Caption, buttons, icon)
+        End Function
+
+        Public Shared Function ShowErrorMessage(ByVal message As String,
+                                                Optional ByVal buttons As MessageBoxButtons = MessageBoxButtons.OK,
+                                                Optional ByVal icon As MessageBoxIcon = MessageBoxIcon.Error,
+                                                Optional ByVal writeLog As Boolean = True) As DialogResult
+            Return MessageBox.Show(If(message, ""), Caption, buttons, icon)
+        End Function
+
+        Public Shared Function ShowInfomationMessage(ByVal message As String,
+                                                     Optional ByVal buttons As MessageBoxButtons = MessageBoxButtons.OK,
+                                                     Optional ByVal icon As MessageBoxIcon = MessageBoxIcon.Information,
+                                                     Optional ByVal writeLog As Boolean = False) As DialogResult
+            Return MessageBox.Show(If(message, ""), Caption, buttons, icon)
+        End Function
+
+        Public Shared Function ShowWarningMessage(ByVal message As String, ByVal ex As Exception,
+                                                  Optional ByVal buttons As MessageBoxButtons = MessageBoxButtons.OK,
+                                                  Optional ByVal icon As MessageBoxIcon = MessageBoxIcon.Warning,
+                                                  Optional ByVal writeLog As Boolean = True) As DialogResult
+            Return ShowErrorMessage(message, ex, buttons, icon, writeLog)
+        End Function
+
+        Public Shared Function ShowWarningMessage(ByVal message As String,
+                                                  Optional ByVal buttons As MessageBoxButtons = MessageBoxButtons.OK,
+                                                  Optional ByVal icon As MessageBoxIcon = MessageBoxIcon.Warning,
+                                                  Optional ByVal writeLog As Boolean = False) As DialogResult
+            Return MessageBox.Show(If(message, ""), Caption, buttons, icon)
+        End Function
+
+        Public Shared Function ShowConfirmMessage(ByVal message As String,
+                                                  Optional ByVal buttons As MessageBoxButtons = MessageBoxButtons.YesNo,
+                                                  Optional ByVal icon As MessageBoxIcon = MessageBoxIcon.Question,
+                                                  Optional ByVal writeLog As Boolean = False) As DialogResult
+            Return MessageBox.Show(If(message, ""), Caption, buttons, icon)
+        End Function
+
+        Public Shared Function ShowConfirmMessage2(ByVal userContext As UserContextData, ByVal message As String,
+                                                   Optional ByVal buttons As MessageBoxButtons = MessageBoxButtons.YesNo,
+                                                   Optional ByVal icon As MessageBoxIcon = MessageBoxIcon.Question,
+                                                   Optional ByVal writeLog As Boolean = False,
+                                                   Optional ByVal size As OutputSize = OutputSize.Normal,
+                                                   Optional ByVal initFocus As MessageButtonInitFocus = MessageButtonInitFocus.Default,
+                                                   Optional ByVal topMost As Boolean = False) As MessageDialogResult2
+            Dim def As MessageBoxDefaultButton = MessageBoxDefaultButton.Button1
+            If initFocus = MessageButtonInitFocus.No AndAlso (buttons = MessageBoxButtons.YesNo OrElse buttons = MessageBoxButtons.YesNoCancel) Then def = MessageBoxDefaultButton.Button2
+            If initFocus = MessageButtonInitFocus.Cancel AndAlso buttons = MessageBoxButtons.YesNoCancel Then def = MessageBoxDefaultButton.Button3
+            Return ToResult2(MessageBox.Show(If(message, ""), Caption, buttons, icon, def))
+        End Function
+
+        Public Shared Function ShowWarningMessage2(ByVal userContext As UserContextData, ByVal message As String,
+                                                   Optional ByVal buttons As MessageBoxButtons = MessageBoxButtons.OK,
+                                                   Optional ByVal icon As MessageBoxIcon = MessageBoxIcon.Warning) As MessageDialogResult2
+            Return ToResult2(MessageBox.Show(If(message, ""), Caption, buttons, icon))
+        End Function
+
+        Private Shared Function ToResult2(ByVal r As DialogResult) As MessageDialogResult2
+            Select Case r
+                Case DialogResult.Yes : Return MessageDialogResult2.Yes
+                Case DialogResult.No : Return MessageDialogResult2.No
+                Case DialogResult.OK : Return MessageDialogResult2.OK
+                Case DialogResult.Cancel : Return MessageDialogResult2.Cancel
+                Case Else : Return MessageDialogResult2.None
+            End Select
+        End Function
+
+#End Region
+
+        ''' <summary>結果表示の入力欄の状態</summary>
+        Public Enum TextState
+            ''' <summary>読み取り専用(背景をコントロール色に)</summary>
+            [ReadOnly]
+            ''' <summary>控えめ(文字を灰色に)</summary>
+            Low
+        End Enum
+
+        ''' <summary>結果表示の入力欄を指定の状態にします</summary>
+        Public Shared Sub SetResultTextState(ByVal target As Control, ByVal state As TextState)
+            If target Is Nothing Then Return
+            Select Case state
+                Case TextState.ReadOnly
+                    Dim box As TextBoxBase = TryCast(target, TextBoxBase)
+                    If box IsNot Nothing Then box.ReadOnly = True
+                    target.TabStop = False
+                    target.BackColor = SystemColors.Control
+                Case TextState.Low
+                    target.ForeColor = SystemColors.GrayText
+            End Select
+        End Sub
+
+        ''' <summary>
+        ''' タスクバーで画面をまとめる ID を付けます。ID は Windows のシェルのウィンドウ属性で、それのない環境では
+        ''' 画面は自分のタスクバー項目のままです(何もしません)。
+        ''' </summary>
+        Public Shared Sub SetTaskBarID(ByVal target As Form, ByVal userContext As UserContextData, ByVal id As Object)
+        End Sub
+
+        ''' <summary>別の画面を共通の方法(FormController)で開きます</summary>
+        ''' <param name="subSystemID">サブシステムID</param>
+        ''' <param name="formID">画面ID</param>
+        ''' <param name="owner">開く元の画面</param>
+        ''' <param name="holder">渡すデータ</param>
+        Public Shared Function OtherFormOpenByCommon(ByVal subSystemID As String, ByVal formID As String, ByVal owner As Form, ByVal holder As DataHolder) As Boolean
+            Return FormController.Instance.Open(formID, owner, holder)
+        End Function
+
+        ''' <summary>マウスホイールの回転でシートを縦に送ります(1 ノッチで 3 行)</summary>
+        Public Shared Sub MouseWheelScroll(ByVal sheet As Object, ByVal delta As Integer)
+            Dim s As GrapeCity.Win.ElTabelle.Sheet = TryCast(sheet, GrapeCity.Win.ElTabelle.Sheet)
+            If s Is Nothing OrElse s.MaxRows = 0 Then Return
+            Dim rows As Integer = -(delta \ 120) * 3
+            Dim row As Integer = Math.Max(0, Math.Min(s.MaxRows - 1, s.ActivePosition.Row + rows))
+            s.ActivePosition = New GrapeCity.Win.ElTabelle.Position(s.ActivePosition.Column, row)
+        End Sub
+
+        ''' <summary>警告音を鳴らします</summary>
+        Public Shared Sub JalnorexBeep()
+            System.Media.SystemSounds.Beep.Play()
+        End Sub
+
+        ''' <summary>マウスカーソルがコントロールの上にあるか</summary>
+        Public Shared Function IsMouseOnControl(ByVal ctl As Control) As Boolean
+            If ctl Is Nothing OrElse Not ctl.IsHandleCreated Then Return False
+            Return ctl.ClientRectangle.Contains(ctl.PointToClient(Control.MousePosition))
+        End Function
+
+        ''' <summary>名前でコントロールを探します(子孫も含む)</summary>
+        Public Shared Function FindControl(ByVal parent As Control, ByVal name As String) As Control
+            If parent Is Nothing Then Return Nothing
+            Dim found As Control() = parent.Controls.Find(name, True)
+            Return If(found.Length > 0, found(0), Nothing)
+        End Function
+
+        ''' <summary>2つの値を入れ替えます</summary>
+        Public Shared Sub Swap(Of T)(ByRef a As T, ByRef b As T)
+            Dim w As T = a
+            a = b
+            b = w
+        End Sub
+
+        ''' <summary>文字列のバイト数(全角2・半角1)</summary>
+        Public Shared Function LenB(ByVal value As String) As Integer
+            If value Is Nothing Then Return 0
+            Return Encoding.GetEncoding(932).GetByteCount(value)
+        End Function
+
+    End Class
+
+    ''' <summary>
+    ''' メッセージID ごとのメッセージ文・ボタンの登録。
+    ''' プログラムのフォルダーの Messages.tsv(メッセージID・種類・文・選択肢、タブ区切り)から読み込みます。
+    ''' 種類は Err/Con/War/Inf、選択肢は「結果名=表示文字」を | で区切って並べます。
+    ''' </summary>
+    Public NotInheritable Class MessageCatalog
+
+        Public Class Entry
+            Public Property Text As String
+            Public Property Buttons As MessageBoxButtons = MessageBoxButtons.OK
+            Public Property Icon As MessageBoxIcon = MessageBoxIcon.Information
+            Public ReadOnly Property Choices As New List(Of KeyValuePair(Of MessageDialogResult2, String))()
+        End Class
+
+        Private Shared m_Entries As Dictionary(Of String, Entry)
+
+        Private Sub New()
+        End Sub
+
+        Private Shared Function Load() As Dictionary(Of String, Entry)
+            If m_Entries IsNot Nothing Then Return m_Entries
+            Dim d As New Dictionary(Of String, Entry)(StringComparer.OrdinalIgnoreCase)
+            Dim path As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Messages.tsv")
+            If System.IO.File.Exists(path) Then
+                For Each line As String In System.IO.File.ReadAllLines(path, Encoding.UTF8)
+                    If line.Trim() = "" OrElse line.StartsWith("#") Then Continue For
+                    Dim cols As String() = line.Split(ControlChars.Tab)
+                    If cols.Length < 3 Then Continue For
+                    Dim e As New Entry()
+                    e.Text = cols(2).Replace("\n", Environment.NewLine)
+                    Select Case cols(1).Trim().ToLowerInvariant()
+                        Case "err" : e.Buttons = MessageBoxButtons.OK : e.Icon = MessageBoxIcon.Error
+                        Case "con" : e.Buttons = MessageBoxButtons.YesNo : e.Icon = MessageBoxIcon.Question
+                        Case "war" : e.Buttons = MessageBoxButtons.OK : e.Icon = MessageBoxIcon.Warning
+                        Case Else : e.Buttons = MessageBoxButtons.OK : e.Icon = MessageBoxIcon.Information
+                    End Select
+                    If cols.Length >= 4 AndAlso cols(3).Trim() <> "" Then
+                        For Each c As String In cols(3).Split("|"c)
+                            Dim kv As String() = c.Split(New Char() {"="c}, 2)
+                            Dim r As MessageDialogResult2
+                            If kv.Length = 2 AndAlso [Enum].TryParse(kv(0).Trim(), True, r) Then
+                                e.Choices.Add(New KeyValuePair(Of MessageDialogResult2, String)(r, kv(1)))
+                            End If
+                        Next
+                    End If
+                    d(cols(0).Trim()) = e
+                Next
+            End If
+            m_Entries = d
+            Return d
+        End Function
+
+        Public Shared Function GetEntry(ByVal messageID As String) As Entry
+            If messageID Is Nothing Then Return Nothing
+            Dim e As Entry = Nothing
+            Load().TryGetValue(messageID, e)
+            Return e
+        End Function
+
+        Public Shared Function GetText(ByVal messageID As String) As String
+            Dim e As Entry = GetEntry(messageID)
+            Return If(e Is Nothing, Nothing, e.Text)
+        End Function
+
+    End Class
+
+    ''' <summary>メッセージ固有の選択肢をボタンで並べるダイアログ</summary>
+    Friend NotInheritable Class ChoiceDialog
+
+        Private Sub New()
+        End Sub
+
+        Public Shared Function Show(ByVal text As String, ByVal icon As MessageBoxIcon, ByVal choices As IList(Of KeyValuePair(Of MessageDialogResult2, String))) As MessageDialogResult2
+            Dim result As MessageDialogResult2 = MessageDialogResult2.Cancel
+            Using f As New Form()
+                f.Text = "財務会計"
+                f.FormBorderStyle = FormBorderStyle.FixedDialog
+                f.StartPosition = FormStartPosition.CenterParent
+                f.MinimizeBox = False : f.MaximizeBox = False
+                Dim lbl As New Label() With {.Text = text, .AutoSize = False}
+                lbl.SetBounds(12, 12, 420, 80)
+                f.Controls.Add(lbl)
+                Dim x As Integer = 12
+                For Each c As KeyValuePair(Of MessageDialogResult2, String) In choices
+                    Dim b As New Button() With {.Text = c.Value, .Tag = c.Key}
+                    b.SetBounds(x, 100, 100, 28)
+                    AddHandler b.Click, Sub(s, e)
+                                            result = CType(DirectCast(s, Button).Tag, MessageDialogResult2)
+                                            f.Close()
+                                        End Sub
+                    f.Controls.Add(b)
+                    x += 106
+                Next
+                f.ClientSize = New Size(Math.Max(444, x + 6), 140)
+                f.ShowDialog()
+            End Using
+            Return result
+        End Function
+
+    End Class
+
+End Namespace

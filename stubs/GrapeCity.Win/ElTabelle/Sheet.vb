@@ -1,0 +1,1241 @@
+' Stand-in for the GrapeCity ElTabelle grids (Sheet, MultiRowSheet, WorkBook), written for this
+' project from the way its files call them (not the vendor's code). Each grid is a UserControl
+' holding a DataGridView in virtual mode over a table of cells that grows as cells are asked for;
+' a multi-row sheet shows each record (MRow) as the rows of its template, cells found by name.
+Imports System.ComponentModel
+
+Namespace GrapeCity.Win.ElTabelle
+
+    ''' <summary>What Sheet and MultiRowSheet share: the cells, the view and the settings.</summary>
+    Public MustInherit Class GridBase
+        Inherits System.Windows.Forms.UserControl
+        Implements ISupportInitialize
+
+        Friend WithEvents View As DataGridView
+        Private ReadOnly m_Cells As New Dictionary(Of Long, Cell)()
+        Private m_Redraw As Boolean = True
+        Private m_Initializing As Boolean
+        Private m_LastRow As Integer = -1
+        Private m_LastColumn As Integer = -1
+        Private m_Moving As Boolean
+
+        Protected Sub New()
+            MyBase.New()
+            View = New DataGridView()
+            View.VirtualMode = True
+            View.Dock = DockStyle.Fill
+            View.AllowUserToAddRows = False
+            View.AllowUserToDeleteRows = False
+            View.AllowUserToResizeRows = False
+            View.RowHeadersVisible = False
+            View.SelectionMode = DataGridViewSelectionMode.CellSelect
+            View.MultiSelect = False
+            View.EditMode = DataGridViewEditMode.EditOnKeystrokeOrF2
+            View.BackgroundColor = SystemColors.Window
+            View.RowTemplate.Height = 20
+            Me.Controls.Add(View)
+            Columns = New LineCollection(Of Column)(Me, Function() GridColumnCount())
+            Rows = New LineCollection(Of Row)(Me, Function() GridRowCount())
+        End Sub
+
+        ''' <summary>Number of rows of the view</summary>
+        Protected MustOverride Function GridRowCount() As Integer
+        ''' <summary>Number of columns of the view</summary>
+        Protected MustOverride Function GridColumnCount() As Integer
+        Protected MustOverride Function CreateCell() As Cell
+        Protected Overridable Function ColumnCaption(ByVal column As Integer) As String
+            Return Nothing
+        End Function
+
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public ReadOnly Property Columns As LineCollection(Of Column)
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public ReadOnly Property Rows As LineCollection(Of Row)
+
+        Public Property Data As SheetData
+        Public Property EditType As EditType
+        Public Property SelectableArea As SelectableArea
+        Public Property SelectionType As SelectionType
+        Public Property ScrollBarStyle As ScrollBarStyle
+        Public Property MouseWheelAction As MouseWheelAction
+        Public Property ExitOnArrows As Boolean
+        Public Property KeepHighlighted As Boolean
+        Public Property HighlightEditText As Boolean
+        Public Property HighlightColor As Color = Color.Empty
+        Public Property FocusBackColor As Color = Color.Empty
+        Public Property FocusForeColor As Color = Color.Empty
+        Public Property GrayAreaColor As Color = Color.Empty
+        Public Property DisabledBackColor As Color = Color.Empty
+        Public Property DisabledForeColor As Color = Color.Empty
+        Public Property AlterLineColor As Boolean
+        Public Property EvenBackColor As Color = Color.Empty
+        Public Property CellsStyle As VisualStyle
+        Public Property ActiveBorder As BorderLine
+        Public Property GridLine As BorderLine
+        Public Property FreezeColumns As Integer
+        Public Property VScrollCount As Integer = 1
+        Public Property AllowIteration As Boolean
+
+        Public Property ScrollBars As ScrollBars
+            Get
+                Return View.ScrollBars
+            End Get
+            Set(value As ScrollBars)
+                View.ScrollBars = value
+            End Set
+        End Property
+
+        ''' <summary>Whether changes are painted at once (False while the caller fills the grid)</summary>
+        <DefaultValue(True)>
+        Public Property Redraw As Boolean
+            Get
+                Return m_Redraw
+            End Get
+            Set(value As Boolean)
+                m_Redraw = value
+                If value Then
+                    ApplyLayout()
+                    View.Invalidate()
+                End If
+            End Set
+        End Property
+
+        ''' <summary>Whether a cell is being edited; False ends the edit</summary>
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public Property EditState As Boolean
+            Get
+                Return View.IsCurrentCellInEditMode
+            End Get
+            Set(value As Boolean)
+                If value Then View.BeginEdit(True) Else View.EndEdit()
+            End Set
+        End Property
+
+        Public Shadows Property ContextMenuStrip As ContextMenuStrip
+            Get
+                Return View.ContextMenuStrip
+            End Get
+            Set(value As ContextMenuStrip)
+                View.ContextMenuStrip = value
+            End Set
+        End Property
+
+        Public Overrides ReadOnly Property Focused As Boolean
+            Get
+                Return MyBase.Focused OrElse View.ContainsFocus
+            End Get
+        End Property
+
+        Public Shadows Function Focus() As Boolean
+            Return View.Focus()
+        End Function
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            m_Initializing = True
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            m_Initializing = False
+            ApplyLayout()
+        End Sub
+
+#Region "cells"
+
+        Private Shared Function Key(ByVal row As Integer, ByVal column As Integer) As Long
+            Return (CLng(row) << 20) Or CLng(column)
+        End Function
+
+        ''' <summary>The cell at a view row/column (created when first asked for)</summary>
+        Protected Function GetCell(ByVal row As Integer, ByVal column As Integer) As Cell
+            Dim c As Cell = Nothing
+            If Not m_Cells.TryGetValue(Key(row, column), c) Then
+                c = CreateCell()
+                c.Owner = Me : c.GridRow = row : c.GridColumn = column
+                m_Cells(Key(row, column)) = c
+            End If
+            Return c
+        End Function
+
+        Protected Function FindCell(ByVal row As Integer, ByVal column As Integer) As Cell
+            Dim c As Cell = Nothing
+            m_Cells.TryGetValue(Key(row, column), c)
+            Return c
+        End Function
+
+        ''' <summary>Removes every cell (values and styles)</summary>
+        Protected Sub ClearCells()
+            m_Cells.Clear()
+            RefreshView()
+        End Sub
+
+        ''' <summary>Removes the cells of view rows from..to and moves the rows below up by count</summary>
+        Protected Sub ShiftRows(ByVal fromRow As Integer, ByVal count As Integer)
+            Dim moved As New Dictionary(Of Long, Cell)()
+            For Each kv As KeyValuePair(Of Long, Cell) In m_Cells
+                Dim c As Cell = kv.Value
+                If c.GridRow < fromRow Then
+                    moved(kv.Key) = c
+                ElseIf c.GridRow >= fromRow + count Then
+                    c.GridRow -= count
+                    moved(Key(c.GridRow, c.GridColumn)) = c
+                End If
+            Next
+            m_Cells.Clear()
+            For Each kv As KeyValuePair(Of Long, Cell) In moved
+                m_Cells(kv.Key) = kv.Value
+            Next
+        End Sub
+
+        Friend Overridable Function DefaultEditor(ByVal row As Integer, ByVal column As Integer) As Object
+            Dim col As Column = Columns.Find(column)
+            Return If(col Is Nothing, Nothing, col.Editor)
+        End Function
+
+        Friend Sub RefreshView()
+            If m_Redraw AndAlso Not m_Initializing Then View.Invalidate()
+        End Sub
+
+        ''' <summary>Sizes the view to the grid's rows and columns</summary>
+        Friend Sub ApplyLayout()
+            If m_Initializing OrElse Not m_Redraw Then Return
+            Dim cols As Integer = Math.Max(0, GridColumnCount())
+            Dim rws As Integer = Math.Max(0, GridRowCount())
+            If View.ColumnCount <> cols Then View.ColumnCount = cols
+            If View.RowCount <> rws Then View.RowCount = rws
+            For i As Integer = 0 To cols - 1
+                Dim col As Column = Columns.Find(i)
+                If col IsNot Nothing Then
+                    View.Columns(i).Width = Math.Max(2, col.Width)
+                    View.Columns(i).Visible = Not col.Hidden AndAlso col.Width > 0
+                End If
+                View.Columns(i).SortMode = DataGridViewColumnSortMode.NotSortable
+                View.Columns(i).HeaderText = If(ColumnCaption(i), "")
+            Next
+            For i As Integer = 0 To rws - 1
+                Dim r As Row = Rows.Find(i)
+                If r IsNot Nothing AndAlso View.Rows(i).Visible = r.Hidden Then
+                    If View.CurrentCell IsNot Nothing AndAlso View.CurrentCell.RowIndex = i Then View.CurrentCell = Nothing
+                    View.Rows(i).Visible = Not r.Hidden
+                End If
+            Next
+            View.Invalidate()
+        End Sub
+
+        ''' <summary>Whether a view cell takes input</summary>
+        Protected Function IsEditable(ByVal row As Integer, ByVal column As Integer) As Boolean
+            If EditType = EditType.NonEditable OrElse EditType = EditType.ReadOnly Then Return False
+            Dim c As Cell = FindCell(row, column)
+            Dim col As Column = Columns.Find(column)
+            If col IsNot Nothing AndAlso col.Lock AndAlso EditType = EditType.Protect Then Return False
+            If c IsNot Nothing AndAlso (Not c.Enabled OrElse (c.Lock AndAlso EditType <> EditType.Normal)) Then Return False
+            If c IsNot Nothing AndAlso c.Lock Then Return False
+            Return True
+        End Function
+
+        Private Sub View_CellValueNeeded(sender As Object, e As DataGridViewCellValueEventArgs) Handles View.CellValueNeeded
+            Dim c As Cell = FindCell(e.RowIndex, e.ColumnIndex)
+            If c Is Nothing Then Return
+            If TypeOf c.Editor Is Editors.CheckBoxEditor Then
+                e.Value = If(c.Value Is Nothing OrElse IsDBNull(c.Value), "", If(CBool(c.Value), "■", "□"))
+            Else
+                e.Value = c.Text
+            End If
+        End Sub
+
+        Private Sub View_CellValuePushed(sender As Object, e As DataGridViewCellValueEventArgs) Handles View.CellValuePushed
+            Dim c As Cell = GetCell(e.RowIndex, e.ColumnIndex)
+            Dim s As String = If(e.Value Is Nothing, "", e.Value.ToString())
+            If TypeOf c.Editor Is Editors.NumberEditor Then
+                Dim d As Decimal
+                If s.Trim() = "" Then
+                    c.Value = Nothing
+                ElseIf Decimal.TryParse(s.Replace(",", ""), d) Then
+                    c.Value = d
+                End If
+            Else
+                c.Value = s
+            End If
+            OnCellEdited(e.RowIndex, e.ColumnIndex)
+        End Sub
+
+        Private Sub View_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles View.CellFormatting
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
+            Dim c As Cell = FindCell(e.RowIndex, e.ColumnIndex)
+            Dim col As Column = Columns.Find(e.ColumnIndex)
+            Dim r As Row = Rows.Find(e.RowIndex)
+            Dim back As Color = Color.Empty
+            Dim fore As Color = Color.Empty
+            If AlterLineColor AndAlso Not EvenBackColor.IsEmpty AndAlso e.RowIndex Mod 2 = 1 Then back = EvenBackColor
+            If col IsNot Nothing AndAlso Not col.BackColor.IsEmpty Then back = col.BackColor
+            If r IsNot Nothing AndAlso Not r.BackColor.IsEmpty Then back = r.BackColor
+            If c IsNot Nothing AndAlso Not c.BackColor.IsEmpty Then back = c.BackColor
+            If col IsNot Nothing AndAlso Not col.ForeColor.IsEmpty Then fore = col.ForeColor
+            If c IsNot Nothing AndAlso Not c.ForeColor.IsEmpty Then fore = c.ForeColor
+            If c IsNot Nothing AndAlso Not c.Enabled AndAlso Not DisabledForeColor.IsEmpty Then fore = DisabledForeColor
+            If Not back.IsEmpty AndAlso back.A = 255 Then e.CellStyle.BackColor = back
+            If Not fore.IsEmpty Then e.CellStyle.ForeColor = fore
+            Dim align As AlignHorizontal = If(c IsNot Nothing, c.AlignHorizontal, If(col IsNot Nothing, col.AlignHorizontal, AlignHorizontal.General))
+            If align = AlignHorizontal.General AndAlso col IsNot Nothing Then align = col.AlignHorizontal
+            If align = AlignHorizontal.General AndAlso c IsNot Nothing AndAlso TypeOf c.Editor Is Editors.NumberEditor Then align = AlignHorizontal.Right
+            Select Case align
+                Case AlignHorizontal.Center : e.CellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+                Case AlignHorizontal.Right : e.CellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+                Case Else : e.CellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
+            End Select
+        End Sub
+
+        Private Sub View_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs) Handles View.CellBeginEdit
+            If Not IsEditable(e.RowIndex, e.ColumnIndex) Then e.Cancel = True
+        End Sub
+
+        Private Sub View_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles View.CellEndEdit
+            OnEditEnded(e.RowIndex, e.ColumnIndex)
+        End Sub
+
+        Private Sub View_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles View.CellClick
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then
+                Dim c As Cell = FindCell(e.RowIndex, e.ColumnIndex)
+                If c IsNot Nothing AndAlso TypeOf c.Editor Is Editors.CheckBoxEditor AndAlso IsEditable(e.RowIndex, e.ColumnIndex) Then
+                    c.Value = Not (c.Value IsNot Nothing AndAlso Not IsDBNull(c.Value) AndAlso CBool(c.Value))
+                    OnCellEdited(e.RowIndex, e.ColumnIndex)
+                End If
+                OnGridCellClick(e.RowIndex, e.ColumnIndex, False)
+            End If
+            OnClick(EventArgs.Empty)
+        End Sub
+
+        Private Sub View_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles View.CellDoubleClick
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then OnGridCellClick(e.RowIndex, e.ColumnIndex, True)
+            OnDoubleClick(EventArgs.Empty)
+        End Sub
+
+        Private Sub View_CurrentCellChanged(sender As Object, e As EventArgs) Handles View.CurrentCellChanged
+            If m_Moving Then Return
+            Dim cur As DataGridViewCell = View.CurrentCell
+            If cur Is Nothing Then Return
+            If cur.RowIndex = m_LastRow AndAlso cur.ColumnIndex = m_LastColumn Then Return
+            Dim oldRow As Integer = m_LastRow, oldColumn As Integer = m_LastColumn
+            If oldRow >= 0 AndAlso Not OnGridLeaveCell(oldRow, oldColumn, cur.RowIndex, cur.ColumnIndex) Then
+                ' the caller cancelled leaving the cell: go back (after this event has finished)
+                Me.BeginInvoke(New Action(Sub() MoveTo(oldRow, oldColumn)))
+                Return
+            End If
+            m_LastRow = cur.RowIndex : m_LastColumn = cur.ColumnIndex
+            OnGridEnteredCell(cur.RowIndex, cur.ColumnIndex)
+        End Sub
+
+        Private Sub View_Scroll(sender As Object, e As ScrollEventArgs) Handles View.Scroll
+            OnScroll(e)
+        End Sub
+
+        Private Sub View_KeyDown(sender As Object, e As KeyEventArgs) Handles View.KeyDown
+            OnKeyDown(e)
+        End Sub
+
+        Private Sub View_KeyPress(sender As Object, e As KeyPressEventArgs) Handles View.KeyPress
+            OnKeyPress(e)
+        End Sub
+
+        Private Sub View_KeyUp(sender As Object, e As KeyEventArgs) Handles View.KeyUp
+            OnKeyUp(e)
+        End Sub
+
+        Private Sub View_MouseDown(sender As Object, e As MouseEventArgs) Handles View.MouseDown
+            OnMouseDown(e)
+        End Sub
+
+        Private Sub View_MouseUp(sender As Object, e As MouseEventArgs) Handles View.MouseUp
+            OnMouseUp(e)
+        End Sub
+
+        Private Sub View_MouseMove(sender As Object, e As MouseEventArgs) Handles View.MouseMove
+            OnMouseMove(e)
+        End Sub
+
+        Private Sub View_MouseWheel(sender As Object, e As MouseEventArgs) Handles View.MouseWheel
+            OnMouseWheel(e)
+        End Sub
+
+        Private Sub View_Enter(sender As Object, e As EventArgs) Handles View.Enter
+            If View.CurrentCell IsNot Nothing Then
+                m_LastRow = View.CurrentCell.RowIndex : m_LastColumn = View.CurrentCell.ColumnIndex
+            End If
+        End Sub
+
+        Private Sub View_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs) Handles View.EditingControlShowing
+            Dim c As Cell = FindCell(View.CurrentCell.RowIndex, View.CurrentCell.ColumnIndex)
+            If c IsNot Nothing AndAlso c.ImeMode <> ImeMode.NoControl Then e.Control.ImeMode = c.ImeMode
+        End Sub
+
+        Protected Overridable Sub OnGridCellClick(ByVal row As Integer, ByVal column As Integer, ByVal doubleClick As Boolean)
+        End Sub
+        ''' <summary>Called before the current cell leaves; returns False when the caller cancelled</summary>
+        Protected Overridable Function OnGridLeaveCell(ByVal row As Integer, ByVal column As Integer, ByVal newRow As Integer, ByVal newColumn As Integer) As Boolean
+            Return True
+        End Function
+        Protected Overridable Sub OnGridEnteredCell(ByVal row As Integer, ByVal column As Integer)
+        End Sub
+        Protected Overridable Sub OnCellEdited(ByVal row As Integer, ByVal column As Integer)
+        End Sub
+        Protected Overridable Sub OnEditEnded(ByVal row As Integer, ByVal column As Integer)
+        End Sub
+
+#End Region
+
+#Region "current cell and scrolling"
+
+        ''' <summary>Makes a view cell the current one</summary>
+        Protected Sub MoveTo(ByVal row As Integer, ByVal column As Integer)
+            ApplyLayout()
+            If row < 0 OrElse column < 0 OrElse row >= View.RowCount OrElse column >= View.ColumnCount Then Return
+            If Not View.Rows(row).Visible OrElse Not View.Columns(column).Visible Then Return
+            m_Moving = True
+            Try
+                View.CurrentCell = View(column, row)
+            Catch ex As InvalidOperationException
+            Finally
+                m_Moving = False
+            End Try
+            m_LastRow = row : m_LastColumn = column
+        End Sub
+
+        Protected ReadOnly Property CurrentRow As Integer
+            Get
+                Return If(View.CurrentCell Is Nothing, Math.Max(0, m_LastRow), View.CurrentCell.RowIndex)
+            End Get
+        End Property
+
+        Protected ReadOnly Property CurrentColumn As Integer
+            Get
+                Return If(View.CurrentCell Is Nothing, Math.Max(0, m_LastColumn), View.CurrentCell.ColumnIndex)
+            End Get
+        End Property
+
+        Protected Property FirstRow As Integer
+            Get
+                Return Math.Max(0, View.FirstDisplayedScrollingRowIndex)
+            End Get
+            Set(value As Integer)
+                ApplyLayout()
+                If value >= 0 AndAlso value < View.RowCount AndAlso View.Rows(value).Visible Then
+                    Try
+                        View.FirstDisplayedScrollingRowIndex = value
+                    Catch ex As InvalidOperationException
+                    End Try
+                End If
+            End Set
+        End Property
+
+        Protected Property FirstColumn As Integer
+            Get
+                Return Math.Max(0, View.FirstDisplayedScrollingColumnIndex)
+            End Get
+            Set(value As Integer)
+                If value >= 0 AndAlso value < View.ColumnCount AndAlso View.Columns(value).Visible Then
+                    Try
+                        View.FirstDisplayedScrollingColumnIndex = value
+                    Catch ex As InvalidOperationException
+                    End Try
+                End If
+            End Set
+        End Property
+
+        Protected ReadOnly Property LastDisplayedRow As Integer
+            Get
+                Return Math.Max(0, FirstRow + View.DisplayedRowCount(False) - 1)
+            End Get
+        End Property
+
+        Protected ReadOnly Property LastDisplayedColumn As Integer
+            Get
+                Return Math.Max(0, FirstColumn + View.DisplayedColumnCount(False) - 1)
+            End Get
+        End Property
+
+        ''' <summary>Rectangle of a view cell in the grid's coordinates</summary>
+        Protected Function CellRectangle(ByVal row As Integer, ByVal column As Integer) As Rectangle
+            If row < 0 OrElse column < 0 OrElse row >= View.RowCount OrElse column >= View.ColumnCount Then Return Rectangle.Empty
+            Return View.GetCellDisplayRectangle(column, row, False)
+        End Function
+
+        ''' <summary>View row/column under a point (-1 outside the cells)</summary>
+        Protected Function HitCell(ByVal p As Point, ByRef row As Integer, ByRef column As Integer) As SheetArea
+            Dim h As DataGridView.HitTestInfo = View.HitTest(p.X, p.Y)
+            row = h.RowIndex : column = h.ColumnIndex
+            Select Case h.Type
+                Case DataGridViewHitTestType.Cell : Return SheetArea.GridArea
+                Case DataGridViewHitTestType.ColumnHeader : Return SheetArea.ColumnHeader
+                Case DataGridViewHitTestType.RowHeader : Return SheetArea.RowHeader
+                Case DataGridViewHitTestType.TopLeftHeader : Return SheetArea.Corner
+            End Select
+            Return SheetArea.None
+        End Function
+
+        ''' <summary>Moves the current cell by a key action</summary>
+        Protected Sub MoveBy(ByVal rows As Integer, ByVal columns As Integer, ByVal wrap As Boolean)
+            Dim r As Integer = CurrentRow + rows
+            Dim c As Integer = CurrentColumn + columns
+            If wrap Then
+                If c >= View.ColumnCount Then c = 0 : r += 1
+                If c < 0 Then c = View.ColumnCount - 1 : r -= 1
+            End If
+            r = Math.Max(0, Math.Min(View.RowCount - 1, r))
+            c = Math.Max(0, Math.Min(View.ColumnCount - 1, c))
+            View.EndEdit()
+            If View.RowCount > 0 AndAlso View.ColumnCount > 0 Then View.CurrentCell = View(c, r)
+        End Sub
+
+        Protected Function SelectedViewCells() As List(Of Point)
+            Dim result As New List(Of Point)()
+            For Each c As DataGridViewCell In View.SelectedCells
+                result.Add(New Point(c.ColumnIndex, c.RowIndex))
+            Next
+            Return result
+        End Function
+
+#End Region
+
+    End Class
+
+    ''' <summary>Grid of cells by column and row.</summary>
+    Public Class Sheet
+        Inherits GridBase
+
+        Public Event CellClick(ByVal sender As Object, ByVal e As ClickEventArgs)
+        Public Event CellDoubleClick(ByVal sender As Object, ByVal e As ClickEventArgs)
+        Public Event LeaveCell(ByVal sender As Object, ByVal e As LeaveCellEventArgs)
+        Public Event EnteredCell(ByVal sender As Object, ByVal e As EventArgs)
+        Public Event CellNotify(ByVal sender As Object, ByVal e As CellNotifyEventArgs)
+        Public Event LeaveEdit(ByVal sender As Object, ByVal e As LeaveEditEventArgs)
+        Public Event ValueChanged(ByVal sender As Object, ByVal e As ValueChangedEventArgs)
+
+        Private m_MaxRows As Integer = 1
+        Private m_MaxColumns As Integer = 1
+
+        Public Sub New()
+            MyBase.New()
+            ColumnHeaders = New HeaderArea() With {.Owner = Me}
+            RowHeaders = New HeaderArea() With {.Owner = Me}
+        End Sub
+
+        Public ReadOnly Property ColumnHeaders As HeaderArea
+        Public ReadOnly Property RowHeaders As HeaderArea
+
+        Protected Overrides Function GridRowCount() As Integer
+            Return m_MaxRows
+        End Function
+        Protected Overrides Function GridColumnCount() As Integer
+            Return m_MaxColumns
+        End Function
+        Protected Overrides Function CreateCell() As Cell
+            Return New Cell()
+        End Function
+        Protected Overrides Function ColumnCaption(ByVal column As Integer) As String
+            Dim c As Column = Columns.Find(column)
+            If c IsNot Nothing AndAlso c.Caption IsNot Nothing Then Return c.Caption
+            Return ColumnHeaders.Caption(column)
+        End Function
+
+        Public Property MaxRows As Integer
+            Get
+                Return m_MaxRows
+            End Get
+            Set(value As Integer)
+                m_MaxRows = Math.Max(0, value) : ApplyLayout()
+            End Set
+        End Property
+
+        Public Property MaxColumns As Integer
+            Get
+                Return m_MaxColumns
+            End Get
+            Set(value As Integer)
+                m_MaxColumns = Math.Max(0, value) : ApplyLayout()
+            End Set
+        End Property
+
+        ''' <summary>Cell at (column, row); same as Item</summary>
+        Public ReadOnly Property Cells(ByVal column As Integer, ByVal row As Integer) As Cell
+            Get
+                Return Me(column, row)
+            End Get
+        End Property
+
+        Private ReadOnly m_MergedRanges As New List(Of Range)()
+
+        ''' <summary>Merges a range of cells (kept in the list of merged ranges)</summary>
+        Public Sub Merge(ByVal range As Range)
+            m_MergedRanges.Add(range)
+        End Sub
+
+        ''' <summary>Whether locked cells are protected from editing</summary>
+        Public Property Protect As Boolean
+
+        ''' <summary>Row coloring mode</summary>
+        Public Property ViewMode As ViewMode
+
+        Default Public ReadOnly Property Item(ByVal column As Integer, ByVal row As Integer) As Cell
+            Get
+                Return GetCell(row, column)
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal position As Position) As Cell
+            Get
+                Return GetCell(position.Row, position.Column)
+            End Get
+        End Property
+
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public Property ActivePosition As Position
+            Get
+                Return New Position(CurrentColumn, CurrentRow)
+            End Get
+            Set(value As Position)
+                MoveTo(value.Row, value.Column)
+            End Set
+        End Property
+
+        <Browsable(False)>
+        Public ReadOnly Property ActiveCell As Cell
+            Get
+                Return GetCell(CurrentRow, CurrentColumn)
+            End Get
+        End Property
+
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public Property TopLeft As Position
+            Get
+                Return New Position(FirstColumn, FirstRow)
+            End Get
+            Set(value As Position)
+                FirstRow = value.Row : FirstColumn = value.Column
+            End Set
+        End Property
+
+        <Browsable(False)>
+        Public ReadOnly Property BottomRight As Position
+            Get
+                Return New Position(LastDisplayedColumn, LastDisplayedRow)
+            End Get
+        End Property
+
+        Public Function PositionToRectangle(ByVal position As Position) As Rectangle
+            Return CellRectangle(position.Row, position.Column)
+        End Function
+
+        Public Function HitTest(ByVal p As Point, ByRef range As Range) As SheetArea
+            Dim r As Integer, c As Integer
+            Dim area As SheetArea = HitCell(p, r, c)
+            range = New Range(c, r, c, r)
+            Return area
+        End Function
+
+        Public Function GetSelectionRanges() As Range()
+            Return SelectedViewCells().Select(Function(p) New Range(p.X, p.Y, p.X, p.Y)).ToArray()
+        End Function
+
+        ''' <summary>Does what a key would do</summary>
+        Public Sub KeyAction(ByVal action As KeyAction)
+            Select Case action
+                Case ElTabelle.KeyAction.NextRow : MoveBy(1, 0, False)
+                Case ElTabelle.KeyAction.PreviousRow : MoveBy(-1, 0, False)
+                Case ElTabelle.KeyAction.NextColumn : MoveBy(0, 1, False)
+                Case ElTabelle.KeyAction.PreviousColumn : MoveBy(0, -1, False)
+                Case ElTabelle.KeyAction.ForwardCell : MoveBy(0, 1, True)
+                Case ElTabelle.KeyAction.BackwardCell : MoveBy(0, -1, True)
+                Case ElTabelle.KeyAction.EndEdit : EditState = False
+                Case ElTabelle.KeyAction.BeginEdit : EditState = True
+                Case ElTabelle.KeyAction.Cancel : View.CancelEdit() : EditState = False
+            End Select
+        End Sub
+
+        ''' <summary>Removes every value and style</summary>
+        Public Sub Clear()
+            ClearCells()
+        End Sub
+
+        Protected Overrides Sub OnGridCellClick(row As Integer, column As Integer, doubleClick As Boolean)
+            Dim e As New ClickEventArgs(New Position(column, row))
+            If doubleClick Then RaiseEvent CellDoubleClick(Me, e) Else RaiseEvent CellClick(Me, e)
+        End Sub
+
+        Protected Overrides Function OnGridLeaveCell(row As Integer, column As Integer, newRow As Integer, newColumn As Integer) As Boolean
+            Dim e As New LeaveCellEventArgs(New Position(column, row), New Position(newColumn, newRow), MoveStatus.OnChanged)
+            RaiseEvent LeaveCell(Me, e)
+            Return Not e.Cancel
+        End Function
+
+        Protected Overrides Sub OnGridEnteredCell(row As Integer, column As Integer)
+            RaiseEvent EnteredCell(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub OnCellEdited(row As Integer, column As Integer)
+            RaiseEvent CellNotify(Me, New CellNotifyEventArgs(New Position(column, row), CellNotifyEvents.DataValueChanged))
+            RaiseEvent ValueChanged(Me, New ValueChangedEventArgs() With {.Position = New Position(column, row)})
+        End Sub
+
+        Protected Overrides Sub OnEditEnded(row As Integer, column As Integer)
+            RaiseEvent LeaveEdit(Me, New LeaveEditEventArgs() With {.Position = New Position(column, row)})
+        End Sub
+
+    End Class
+
+    ''' <summary>Several cells set together.</summary>
+    Public Class CellRange
+        Private ReadOnly m_Cells As List(Of Cell)
+        Public Sub New(ByVal cells As List(Of Cell))
+            m_Cells = cells
+        End Sub
+        ''' <summary>Sets the border line of every cell of the range</summary>
+        Public Sub SetBorder(ByVal line As BorderLine, ByVal borders As Borders)
+            For Each c As Cell In m_Cells
+                c.SetBorder(line, borders)
+            Next
+        End Sub
+    End Class
+
+    ''' <summary>Cells of a multi-row template: rows and columns, names of the cells, row heights and editors.</summary>
+    Public Class TemplateCells
+        Private ReadOnly m_Keys As New Dictionary(Of String, Point)(StringComparer.OrdinalIgnoreCase)
+        Private ReadOnly m_Cells As New Dictionary(Of Long, Cell)()
+        Private m_MaxColumns As Integer
+        Public Property MaxRows As Integer = 1
+        Public Property RowHeight As Integer = 20
+
+        Public Property MaxColumns As Integer
+            Get
+                Return m_MaxColumns
+            End Get
+            Set(value As Integer)
+                m_MaxColumns = Math.Max(0, value)
+            End Set
+        End Property
+
+        Public Function GetRowHeight(ByVal row As Integer) As Integer
+            Return RowHeight
+        End Function
+
+        Private ReadOnly m_Merged As New List(Of TRange)()
+
+        ''' <summary>Merged ranges of the template</summary>
+        Public Function GetMergedRanges() As List(Of TRange)
+            Return New List(Of TRange)(m_Merged)
+        End Function
+
+        ''' <summary>Template cells from (column1, row1) to (column2, row2)</summary>
+        Default Public ReadOnly Property Item(ByVal column1 As Integer, ByVal row1 As Integer, ByVal column2 As Integer, ByVal row2 As Integer) As CellRange
+            Get
+                Dim cells As New List(Of Cell)()
+                For r As Integer = Math.Min(row1, row2) To Math.Max(row1, row2)
+                    For c As Integer = Math.Min(column1, column2) To Math.Max(column1, column2)
+                        cells.Add(Me(c, r))
+                    Next
+                Next
+                Return New CellRange(cells)
+            End Get
+        End Property
+
+        ''' <summary>Merges a range of template cells</summary>
+        Public Sub Merge(ByVal range As TRange)
+            m_Merged.Add(range)
+        End Sub
+
+        ''' <summary>Removes the merge of a range</summary>
+        Public Sub Unmerge(ByVal range As TRange)
+            m_Merged.RemoveAll(Function(r) r.LeftColumn = range.LeftColumn AndAlso r.TopRow = range.TopRow AndAlso r.RightColumn = range.RightColumn AndAlso r.BottomRow = range.BottomRow)
+        End Sub
+
+        ''' <summary>Line drawn around each record's cells</summary>
+        Public Property EdgeLine As GridLine
+
+        ''' <summary>Fore color of every template cell (set on each cell)</summary>
+        Public Property ForeColor As Color
+            Get
+                Return m_ForeColor
+            End Get
+            Set(value As Color)
+                m_ForeColor = value
+                For Each c As Cell In m_Cells.Values : c.ForeColor = value : Next
+            End Set
+        End Property
+        Private m_ForeColor As Color = Color.Empty
+
+        ''' <summary>Back color of every template cell (set on each cell)</summary>
+        Public Property BackColor As Color
+            Get
+                Return m_BackColor
+            End Get
+            Set(value As Color)
+                m_BackColor = value
+                For Each c As Cell In m_Cells.Values : c.BackColor = value : Next
+            End Set
+        End Property
+        Private m_BackColor As Color = Color.Empty
+
+        ''' <summary>Colors of disabled template cells</summary>
+        Public Property DisabledForeColor As Color = SystemColors.GrayText
+        Public Property DisabledBackColor As Color = SystemColors.Control
+
+        ''' <summary>Template cell (its editor and style are those of every record's cell there)</summary>
+        Default Public ReadOnly Property Item(ByVal column As Integer, ByVal row As Integer) As Cell
+            Get
+                Dim k As Long = (CLng(row) << 20) Or column
+                Dim c As Cell = Nothing
+                If Not m_Cells.TryGetValue(k, c) Then
+                    c = New MCell() With {.GridRow = row, .GridColumn = column}
+                    c.Editor = New Editors.TextEditor()
+                    m_Cells(k) = c
+                    If column >= m_MaxColumns Then m_MaxColumns = column + 1
+                    If row >= MaxRows Then MaxRows = row + 1
+                End If
+                Return c
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal key As String) As Cell
+            Get
+                Dim p As Point = GetIndex(key)
+                Return Item(p.X, p.Y)
+            End Get
+        End Property
+
+        Friend Function FindTemplateCell(ByVal row As Integer, ByVal column As Integer) As Cell
+            Dim c As Cell = Nothing
+            m_Cells.TryGetValue((CLng(row) << 20) Or column, c)
+            Return c
+        End Function
+
+        ''' <summary>Column (X) and row (Y) of a named cell; a new name gets the next column of the first row</summary>
+        Public Function GetIndex(ByVal key As String) As Point
+            Dim p As Point
+            If Not m_Keys.TryGetValue(key, p) Then
+                p = New Point(m_MaxColumns, 0)
+                m_Keys(key) = p
+                m_MaxColumns += 1
+            End If
+            Return p
+        End Function
+
+        Public Function HasKey(ByVal key As String) As Boolean
+            Return m_Keys.ContainsKey(key)
+        End Function
+
+        ''' <summary>Name of the cell at a column/row (Nothing if unnamed)</summary>
+        Public Function GetKey(ByVal column As Integer, ByVal row As Integer) As String
+            For Each kv As KeyValuePair(Of String, Point) In m_Keys
+                If kv.Value.X = column AndAlso kv.Value.Y = row Then Return kv.Key
+            Next
+            Return Nothing
+        End Function
+
+        Public Sub SetKey(ByVal key As String, ByVal column As Integer, ByVal row As Integer)
+            m_Keys(key) = New Point(column, row)
+            If column >= m_MaxColumns Then m_MaxColumns = column + 1
+            If row >= MaxRows Then MaxRows = row + 1
+        End Sub
+
+        Friend Function CopyTo(ByVal target As TemplateCells) As TemplateCells
+            For Each kv As KeyValuePair(Of String, Point) In m_Keys
+                target.m_Keys(kv.Key) = kv.Value
+            Next
+            For Each kv As KeyValuePair(Of Long, Cell) In m_Cells
+                Dim c As New MCell() With {.GridRow = kv.Value.GridRow, .GridColumn = kv.Value.GridColumn}
+                Dim ed As ICloneable = TryCast(kv.Value.Editor, ICloneable)
+                c.Editor = If(ed Is Nothing, kv.Value.Editor, ed.Clone())
+                c.BackColor = kv.Value.BackColor : c.ForeColor = kv.Value.ForeColor : c.Lock = kv.Value.Lock
+                target.m_Cells(kv.Key) = c
+            Next
+            target.m_MaxColumns = m_MaxColumns : target.MaxRows = MaxRows : target.RowHeight = RowHeight
+            Return target
+        End Function
+    End Class
+
+    ''' <summary>Layout of one record of a multi-row sheet.</summary>
+    Public Class Template
+        Implements ICloneable
+        Public Property Cells As New TemplateCells()
+        Public Property ColumnHeaders As New TemplateCells()
+        Public Property RowHeaders As New TemplateCells()
+        Public ReadOnly Property ColumnWidths As New Dictionary(Of Integer, Integer)()
+        Public Function Clone() As Object Implements ICloneable.Clone
+            Dim t As New Template()
+            Cells.CopyTo(t.Cells) : ColumnHeaders.CopyTo(t.ColumnHeaders) : RowHeaders.CopyTo(t.RowHeaders)
+            For Each kv As KeyValuePair(Of Integer, Integer) In ColumnWidths
+                t.ColumnWidths(kv.Key) = kv.Value
+            Next
+            Return t
+        End Function
+    End Class
+
+    ''' <summary>One record of a multi-row sheet.</summary>
+    Public Class MRow
+        Private ReadOnly m_Sheet As MultiRowSheet
+        Private ReadOnly m_Index As Integer
+        Friend Sub New(ByVal sheet As MultiRowSheet, ByVal index As Integer)
+            m_Sheet = sheet : m_Index = index
+        End Sub
+        Default Public ReadOnly Property Item(ByVal key As String) As MCell
+            Get
+                Return m_Sheet.Item(m_Index, key)
+            End Get
+        End Property
+        Default Public ReadOnly Property Item(ByVal column As Integer, ByVal row As Integer) As MCell
+            Get
+                Return m_Sheet.Item(m_Index, column, row)
+            End Get
+        End Property
+        Public ReadOnly Property Index As Integer
+            Get
+                Return m_Index
+            End Get
+        End Property
+    End Class
+
+    Public Class MRowCollection
+        Private ReadOnly m_Sheet As MultiRowSheet
+        Friend Sub New(ByVal sheet As MultiRowSheet)
+            m_Sheet = sheet
+        End Sub
+        Default Public ReadOnly Property Item(ByVal index As Integer) As MRow
+            Get
+                Return New MRow(m_Sheet, index)
+            End Get
+        End Property
+        Public ReadOnly Property Count As Integer
+            Get
+                Return m_Sheet.MaxMRows
+            End Get
+        End Property
+    End Class
+
+    ''' <summary>Grid whose records (MRows) each hold the cells of the template, found by name.</summary>
+    Public Class MultiRowSheet
+        Inherits GridBase
+
+        Public Event CellClick(ByVal sender As Object, ByVal e As MClickEventArgs)
+        Public Event CellDoubleClick(ByVal sender As Object, ByVal e As MClickEventArgs)
+        Public Event LeaveCell(ByVal sender As Object, ByVal e As MLeaveCellEventArgs)
+        Public Event EnteringCell(ByVal sender As Object, ByVal e As MEnteringCellEventArgs)
+        Public Event EnteredCell(ByVal sender As Object, ByVal e As EventArgs)
+        Public Event LeaveEdit(ByVal sender As Object, ByVal e As MLeaveEditEventArgs)
+        Public Event CellNotify(ByVal sender As Object, ByVal e As MCellNotifyEventArgs)
+        Public Event ResultString(ByVal sender As Object, ByVal e As ResultStringEventArgs)
+
+        Private m_Template As New Template()
+        Private m_MaxMRows As Integer
+        Private m_DataSource As Object
+        Private m_DataMember As String = ""
+
+        Public Sub New()
+            MyBase.New()
+            ColumnHeaders = New HeaderArea() With {.Owner = Me}
+            RowHeaders = New HeaderArea() With {.Owner = Me}
+            RowFooters = New HeaderArea() With {.Owner = Me}
+            MRows = New MRowCollection(Me)
+        End Sub
+
+        Public ReadOnly Property ColumnHeaders As HeaderArea
+        Public ReadOnly Property RowHeaders As HeaderArea
+        Public ReadOnly Property RowFooters As HeaderArea
+        <Browsable(False)>
+        Public ReadOnly Property MRows As MRowCollection
+        ''' <summary>Columns of the template</summary>
+        Public ReadOnly Property MaxColumns As Integer
+            Get
+                Return If(Template Is Nothing, 0, Template.Cells.MaxColumns)
+            End Get
+        End Property
+
+        Public Property ViewMode As MViewMode
+        Public Property VScrollUnit As VScrollUnit
+        Public Property VScrollOnMRow As Boolean
+        Public Property AlternateMRowColor As Boolean
+        Public Property MRowColorPattern As Color()
+        Public Property DataBindingMode As DataBindingMode
+        Public Property ShowResizeTip As DirectionMode
+
+        Private ReadOnly Property RowsPerMRow As Integer
+            Get
+                Return Math.Max(1, m_Template.Cells.MaxRows)
+            End Get
+        End Property
+
+        Protected Overrides Function GridRowCount() As Integer
+            Return m_MaxMRows * RowsPerMRow
+        End Function
+        Protected Overrides Function GridColumnCount() As Integer
+            Return m_Template.Cells.MaxColumns
+        End Function
+        Protected Overrides Function CreateCell() As Cell
+            Return New MCell()
+        End Function
+        Protected Overrides Function ColumnCaption(ByVal column As Integer) As String
+            Dim h As Cell = m_Template.ColumnHeaders.FindTemplateCell(0, column)
+            If h IsNot Nothing Then Return h.Text
+            Dim hc As String = ColumnHeaders.Caption(column)
+            If hc IsNot Nothing Then Return hc
+            Return m_Template.Cells.GetKey(column, 0)
+        End Function
+
+        Friend Overrides Function DefaultEditor(ByVal row As Integer, ByVal column As Integer) As Object
+            Dim t As Cell = m_Template.Cells.FindTemplateCell(row Mod RowsPerMRow, column)
+            If t IsNot Nothing Then Return t.Editor
+            Return MyBase.DefaultEditor(row, column)
+        End Function
+
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public Property Template As Template
+            Get
+                Return m_Template
+            End Get
+            Set(value As Template)
+                m_Template = If(value, New Template())
+                For Each kv As KeyValuePair(Of Integer, Integer) In m_Template.ColumnWidths
+                    Columns(kv.Key).Width = kv.Value
+                Next
+                ApplyLayout()
+            End Set
+        End Property
+
+        Public Property MaxMRows As Integer
+            Get
+                Return m_MaxMRows
+            End Get
+            Set(value As Integer)
+                value = Math.Max(0, value)
+                If value < m_MaxMRows Then ShiftRows(value * RowsPerMRow, (m_MaxMRows - value) * RowsPerMRow)
+                m_MaxMRows = value
+                ApplyLayout()
+            End Set
+        End Property
+
+        Private Function ViewRow(ByVal mRow As Integer, ByVal row As Integer) As Integer
+            Return mRow * RowsPerMRow + row
+        End Function
+
+        Private Function ToMPosition(ByVal viewRow As Integer, ByVal column As Integer) As MPosition
+            Return New MPosition(viewRow \ RowsPerMRow, column, viewRow Mod RowsPerMRow)
+        End Function
+
+        Default Public ReadOnly Property Item(ByVal mRow As Integer, ByVal key As String) As MCell
+            Get
+                Dim p As Point = m_Template.Cells.GetIndex(key)
+                Dim c As MCell = Item(mRow, p.X, p.Y)
+                c.Key = key
+                Return c
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal mRow As Integer, ByVal column As Integer, ByVal row As Integer) As MCell
+            Get
+                Return DirectCast(GetCell(ViewRow(mRow, row), column), MCell)
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal position As MPosition) As MCell
+            Get
+                Return Item(position.MRow, position.Column, position.Row)
+            End Get
+        End Property
+
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public Property ActivePosition As MPosition
+            Get
+                Return ToMPosition(CurrentRow, CurrentColumn)
+            End Get
+            Set(value As MPosition)
+                MoveTo(ViewRow(value.MRow, value.Row), value.Column)
+            End Set
+        End Property
+
+        <Browsable(False)>
+        Public ReadOnly Property ActiveCell As MCell
+            Get
+                Dim p As MPosition = ActivePosition
+                Return Item(p)
+            End Get
+        End Property
+
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public Property ActiveMRowIndex As Integer
+            Get
+                Return ActivePosition.MRow
+            End Get
+            Set(value As Integer)
+                Dim p As MPosition = ActivePosition
+                ActivePosition = New MPosition(value, p.Column, p.Row)
+            End Set
+        End Property
+
+        ''' <summary>Name of the current cell</summary>
+        <Browsable(False)>
+        Public ReadOnly Property ActiveCellKey As String
+            Get
+                Dim p As MPosition = ActivePosition
+                Return If(m_Template.Cells.GetKey(p.Column, p.Row), "")
+            End Get
+        End Property
+
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public Property TopLeft As MPosition
+            Get
+                Return ToMPosition(FirstRow, FirstColumn)
+            End Get
+            Set(value As MPosition)
+                FirstRow = ViewRow(value.MRow, value.Row) : FirstColumn = value.Column
+            End Set
+        End Property
+
+        <Browsable(False)>
+        Public ReadOnly Property BottomRight As MPosition
+            Get
+                Return ToMPosition(LastDisplayedRow, LastDisplayedColumn)
+            End Get
+        End Property
+
+        Public Function GetColumnWidth(ByVal column As Integer) As Integer
+            Dim c As Column = Columns.Find(column)
+            Return If(c Is Nothing, 80, If(c.Hidden, 0, c.Width))
+        End Function
+
+        Public Function GetColumnWidth(ByVal fromColumn As Integer, ByVal toColumn As Integer) As Integer()
+            Dim result As New List(Of Integer)()
+            For i As Integer = fromColumn To toColumn
+                result.Add(GetColumnWidth(i))
+            Next
+            Return result.ToArray()
+        End Function
+
+        Public Sub SetColumnWidth(ByVal column As Integer, ByVal width As Integer)
+            Columns(column).Width = width
+            Columns(column).Hidden = (width <= 0)
+        End Sub
+
+        Public Function PositionToRectangle(ByVal position As MPosition) As Rectangle
+            Return CellRectangle(ViewRow(position.MRow, position.Row), position.Column)
+        End Function
+
+        Public Function GetSelectionRanges() As MRange()
+            Return SelectedViewCells().Select(Function(p)
+                                                  Dim m As MPosition = ToMPosition(p.Y, p.X)
+                                                  Return New MRange(m.MRow, m.Column, m.Row, m.MRow, m.Column, m.Row)
+                                              End Function).ToArray()
+        End Function
+
+        Public Sub KeyAction(ByVal action As MKeyAction)
+            Select Case action
+                Case MKeyAction.Up : MoveBy(-1, 0, False)
+                Case MKeyAction.Down : MoveBy(1, 0, False)
+                Case MKeyAction.Left : MoveBy(0, -1, False)
+                Case MKeyAction.Right : MoveBy(0, 1, False)
+                Case MKeyAction.NextCell, MKeyAction.MTabNext : MoveBy(0, 1, True)
+                Case MKeyAction.PreviousCell, MKeyAction.MTabPrevious : MoveBy(0, -1, True)
+                Case MKeyAction.EndKey : MoveBy(0, GridColumnCount(), False)
+                Case MKeyAction.HomeKey : MoveBy(0, -GridColumnCount(), False)
+                Case MKeyAction.EndEdit : EditState = False
+            End Select
+        End Sub
+
+        ''' <summary>Rows shown from a DataTable, DataView or DataSet (with DataMember): one record per row, cells by column name</summary>
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public Property DataSource As Object
+            Get
+                Return m_DataSource
+            End Get
+            Set(value As Object)
+                m_DataSource = value
+                FillFromSource()
+            End Set
+        End Property
+
+        Public Property DataMember As String
+            Get
+                Return m_DataMember
+            End Get
+            Set(value As String)
+                m_DataMember = If(value, "")
+                FillFromSource()
+            End Set
+        End Property
+
+        Private Sub FillFromSource()
+            Dim view As System.Data.DataView = Nothing
+            If TypeOf m_DataSource Is System.Data.DataView Then
+                view = DirectCast(m_DataSource, System.Data.DataView)
+            ElseIf TypeOf m_DataSource Is System.Data.DataTable Then
+                view = DirectCast(m_DataSource, System.Data.DataTable).DefaultView
+            ElseIf TypeOf m_DataSource Is System.Data.DataSet Then
+                Dim ds As System.Data.DataSet = DirectCast(m_DataSource, System.Data.DataSet)
+                If m_DataMember <> "" AndAlso ds.Tables.Contains(m_DataMember) Then
+                    view = ds.Tables(m_DataMember).DefaultView
+                ElseIf ds.Tables.Count > 0 AndAlso m_DataMember = "" Then
+                    view = ds.Tables(0).DefaultView
+                End If
+            End If
+            If view Is Nothing Then Return
+            ClearCells()
+            m_MaxMRows = view.Count
+            For i As Integer = 0 To view.Count - 1
+                For Each col As System.Data.DataColumn In view.Table.Columns
+                    Dim v As Object = view(i)(col.ColumnName)
+                    Item(i, col.ColumnName).Value = If(IsDBNull(v), Nothing, v)
+                Next
+            Next
+            ApplyLayout()
+        End Sub
+
+        Protected Overrides Sub OnGridCellClick(row As Integer, column As Integer, doubleClick As Boolean)
+            Dim e As New MClickEventArgs(ToMPosition(row, column))
+            If doubleClick Then RaiseEvent CellDoubleClick(Me, e) Else RaiseEvent CellClick(Me, e)
+        End Sub
+
+        Protected Overrides Function OnGridLeaveCell(row As Integer, column As Integer, newRow As Integer, newColumn As Integer) As Boolean
+            Dim e As New MLeaveCellEventArgs(ToMPosition(row, column), ToMPosition(newRow, newColumn), MoveStatus.OnChanged)
+            RaiseEvent LeaveCell(Me, e)
+            If e.Cancel Then Return False
+            Dim en As New MEnteringCellEventArgs(ToMPosition(newRow, newColumn))
+            RaiseEvent EnteringCell(Me, en)
+            Return Not en.Cancel
+        End Function
+
+        Protected Overrides Sub OnGridEnteredCell(row As Integer, column As Integer)
+            RaiseEvent EnteredCell(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub OnCellEdited(row As Integer, column As Integer)
+            RaiseEvent CellNotify(Me, New MCellNotifyEventArgs(ToMPosition(row, column), CellNotifyEvents.DataValueChanged))
+        End Sub
+
+        Protected Overrides Sub OnEditEnded(row As Integer, column As Integer)
+            RaiseEvent LeaveEdit(Me, New MLeaveEditEventArgs(ToMPosition(row, column)))
+        End Sub
+
+        ''' <summary>Passes the IME reading of typed text to ResultString handlers</summary>
+        Public Sub OnResultString(ByVal readString As String)
+            RaiseEvent ResultString(Me, New ResultStringEventArgs(readString))
+        End Sub
+
+    End Class
+
+    ''' <summary>Book of sheets: a panel holding the sheet controls placed on it.</summary>
+    Public Class WorkBook
+        Inherits System.Windows.Forms.Panel
+        Implements ISupportInitialize
+        Public Property ShowTabs As Boolean
+        Public Property TabFont As Font
+        Public Property SyncFormula As Boolean
+        Public Property ProcessTabKey As Boolean
+        Public Property KeepHighlighted As Boolean
+        Public Property AutoCalculate As Boolean
+        Public Property AllowTabsResize As Boolean
+        Public Property AllowIteration As Boolean
+        Public Property ScrollBars As ScrollBars
+        Public Property ScrollBarStyle As ScrollBarStyle
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+End Namespace

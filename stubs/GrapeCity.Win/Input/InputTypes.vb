@@ -1,0 +1,488 @@
+' Stand-in for the GrapeCity Win Input editor types, written for this project from the way its
+' files call them (not the vendor's code). Editors derive from the Windows Forms text and combo
+' boxes; the settings objects hold what the designer files assign.
+Namespace GrapeCity.Win.Input
+
+    Public Enum ExitKeys
+        None = 0
+        Enter
+        ShiftEnter
+        Tab
+        ShiftTab
+        BackTab
+        Up
+        Down
+        Left
+        Right
+        [Next]
+        NextControl
+        PreviousControl
+        CharInput
+    End Enum
+
+    Public Enum KeyActions
+        None = 0
+        NextControl
+        PreviousControl
+        Clear
+        Undo
+        SpinUp
+        SpinDown
+        DropDown
+        ApplyRecommendedValue
+        DoCalculate
+        EditNextControl
+        EditPreviousControl
+        EmulateShiftTab
+        EmulateTab
+        FocusNextControl
+        FocusPreviousControl
+        GotoNext
+        GotoPrevious
+        ImeEnter
+        ImeShiftEnter
+        KeyExit
+        KeyExitReverse
+        MoveNextCell
+        [Next]
+        Previous
+    End Enum
+
+    Public Enum TargetMember
+        Value = 0
+        Text
+        InternalCode
+        Description
+    End Enum
+
+    Public Enum ButtonPosition
+        [Default] = 0
+        None
+        Inside
+        Outside
+        Right
+        Left
+        Edit
+        Hidden
+        Hide
+    End Enum
+
+    Public Enum Visibility
+        [Default] = 0
+        NotShown
+        AlwaysShown
+        ShowOnFocus
+        ShowAlways
+        Always
+        [Auto]
+        Automatic
+        Invisible
+        Never
+        [On]
+    End Enum
+
+    Public Enum AlignHorizontal
+        Left = 0
+        Center
+        Right
+        Far
+        Near
+    End Enum
+
+    Public Enum AlignVertical
+        Top = 0
+        Middle
+        Center
+        Bottom
+    End Enum
+
+    Public Enum ControlEffect
+        [Default] = 0
+        Flat
+        Sunken
+        Raised
+        Number
+        Highlight
+        [Double]
+        Glow
+        MicroGraphite
+        ModernBorder
+        None
+        Normal
+        [Single]
+        ArcRound
+        BorderColor
+        FlatSingle
+        Focus
+        HighEmphasis
+        RaisedFlat
+        Red
+    End Enum
+
+    Public Enum ClearAction
+        Zero = 0
+        DataSourceValue
+        Null
+        [Nothing]
+        ResetAll
+        UndoAllOrClear
+        [Default]
+    End Enum
+
+    Public Enum ValueSign
+        Both = 0
+        Positive
+        Negative
+    End Enum
+
+    Public Enum ImeSentenceMode
+        None = 0
+        Normal
+    End Enum
+
+    Public Enum AllowSpace
+        None = 0
+        Narrow
+        Wide
+        Both
+        Disable
+        Disabled
+    End Enum
+
+    Public Enum ListBoxStyle
+        [Default] = 0
+        Flat
+        Standard
+        CodeAndName
+    End Enum
+
+    Public Enum TextBoxStyle
+        [Default] = 0
+        Flat
+        Standard
+    End Enum
+
+    Public Enum ScrollBarMode
+        [Default] = 0
+        Automatic
+        Fixed
+    End Enum
+
+    Public Enum IconType
+        None = 0
+        Information
+        Warning
+        [Error]
+    End Enum
+
+    ''' <summary>キー操作とその動作の組</summary>
+    Public Class ShortcutCollection
+        Private ReadOnly m_Map As New Dictionary(Of Keys, KeyActions)()
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(ByVal keyNames As String(), ByVal actions As KeyActions())
+            For i As Integer = 0 To Math.Min(keyNames.Length, actions.Length) - 1
+                Dim k As Keys = ParseKeys(keyNames(i))
+                If k <> Keys.None Then m_Map(k) = actions(i)
+            Next
+        End Sub
+
+        Private Shared Function ParseKeys(ByVal name As String) As Keys
+            Dim result As Keys = Keys.None
+            For Each part As String In name.Split("+"c)
+                Dim p As String = part.Trim()
+                Select Case p.ToLowerInvariant()
+                    Case "ctrl", "control" : result = result Or Keys.Control
+                    Case "shift" : result = result Or Keys.Shift
+                    Case "alt" : result = result Or Keys.Alt
+                    Case Else
+                        Dim k As Keys
+                        If [Enum].TryParse(p, True, k) Then result = result Or k Else Return Keys.None
+                End Select
+            Next
+            Return result
+        End Function
+
+        ''' <summary>キーに割り当てた動作(なければ None)</summary>
+        Public Function GetAction(ByVal keyData As Keys) As KeyActions
+            Dim a As KeyActions
+            If m_Map.TryGetValue(keyData, a) Then Return a
+            Return KeyActions.None
+        End Function
+
+        Public ReadOnly Property Count As Integer
+            Get
+                Return m_Map.Count
+            End Get
+        End Property
+
+        Public Sub Remove(ByVal keyData As Keys)
+            m_Map.Remove(keyData)
+        End Sub
+
+        Public Sub Add(ByVal keyData As Keys, ByVal actions As Integer())
+            m_Map(keyData) = If(actions Is Nothing OrElse actions.Length = 0 OrElse actions(0) < 0, KeyActions.None, CType(actions(0), KeyActions))
+        End Sub
+    End Class
+
+    ''' <summary>ドロップダウンボタンの設定</summary>
+    Public Class DropDown
+        Public Sub New()
+        End Sub
+        Public Sub New(ByVal position As ButtonPosition, ByVal flat As Boolean, ByVal visible As Visibility, ByVal style As FlatStyle)
+            Me.Position = position : Me.Visible = visible : Me.FlatStyle = style
+        End Sub
+        Public Property Position As ButtonPosition
+        Public Property Visible As Visibility
+        Public Property FlatStyle As FlatStyle
+        Public Property Enabled As Boolean = True
+    End Class
+
+    ''' <summary>スピンボタンの設定</summary>
+    Public Class Spin
+        Public Sub New()
+        End Sub
+        Public Sub New(ByVal spinOnKeys As Object, ByVal increment As Decimal, ByVal spinWrap As Boolean, ByVal allowSpin As Boolean,
+                       ByVal position As ButtonPosition, ByVal flat As Boolean, ByVal visible As Visibility, ByVal style As FlatStyle)
+            Me.Increment = increment : Me.Position = position : Me.Visible = visible
+        End Sub
+        Public Property Increment As Decimal = 1
+        Public Property Position As ButtonPosition
+        Public Property Visible As Visibility
+    End Class
+
+    ''' <summary>余白</summary>
+    Public Class Margins
+        Public Sub New()
+        End Sub
+        Public Sub New(ByVal left As Integer, ByVal top As Integer, ByVal right As Integer, ByVal bottom As Integer)
+            Me.Left = left : Me.Top = top : Me.Right = right : Me.Bottom = bottom
+        End Sub
+        Public Property Left As Integer
+        Public Property Top As Integer
+        Public Property Right As Integer
+        Public Property Bottom As Integer
+    End Class
+
+    ''' <summary>数値の表示書式(正・負・ゼロ・空の書式)</summary>
+    Public Class NumberDisplayFormat
+        Public Sub New()
+        End Sub
+        Public Sub New(ByVal pattern As String, ByVal positivePrefix As String, ByVal positiveSuffix As String,
+                       ByVal negativePrefix As String, ByVal negativeSuffix As String, ByVal zero As String, ByVal nullText As String)
+            Me.Pattern = pattern : Me.PositivePrefix = positivePrefix : Me.PositiveSuffix = positiveSuffix
+            Me.NegativePrefix = negativePrefix : Me.NegativeSuffix = negativeSuffix : Me.ZeroText = zero : Me.NullText = nullText
+        End Sub
+        Public Property Pattern As String = ""
+        Public Property PositivePrefix As String = ""
+        Public Property PositiveSuffix As String = ""
+        Public Property NegativePrefix As String = "-"
+        Public Property NegativeSuffix As String = ""
+        Public Property ZeroText As String = ""
+        ''' <summary>ゼロのときの表示(ZeroText と同じ)</summary>
+        Public Property Zero As String
+            Get
+                Return ZeroText
+            End Get
+            Set(value As String)
+                ZeroText = value
+            End Set
+        End Property
+        Public Property NullText As String = ""
+
+        ''' <summary>値を書式に従って文字列にします</summary>
+        Public Function FormatValue(ByVal value As Object) As String
+            If value Is Nothing OrElse IsDBNull(value) Then Return NullText
+            Dim d As Decimal
+            If Not Decimal.TryParse(value.ToString(), d) Then Return value.ToString()
+            If d = 0 AndAlso Not String.IsNullOrEmpty(ZeroText) Then Return ZeroText
+            Dim body As String = Math.Abs(d).ToString(If(String.IsNullOrEmpty(Pattern), "0", Pattern))
+            If body = "" Then body = "0"
+            If d < 0 Then Return NegativePrefix & body & NegativeSuffix
+            Return PositivePrefix & body & PositiveSuffix
+        End Function
+    End Class
+
+    ''' <summary>入力欄に表示するチップの設定</summary>
+    Public Class TipInfo
+        Public Sub New()
+        End Sub
+        Public Sub New(ByVal ParamArray args() As Object)
+            If args IsNot Nothing AndAlso args.Length > 0 Then Me.Title = TryCast(args(0), String)
+            If args IsNot Nothing AndAlso args.Length > 4 Then Me.Text = TryCast(args(4), String)
+        End Sub
+        Public Property Title As String
+        Public Property Text As String
+    End Class
+
+    ''' <summary>コンボボックスの項目</summary>
+    Public Class ComboItem
+        Public Sub New()
+        End Sub
+        Public Sub New(ByVal text As String)
+            Me.Content = text
+        End Sub
+        Public Sub New(ByVal indent As Integer, ByVal image As Object, ByVal text As String, ByVal description As Object, ByVal value As Object,
+                       ByVal backColor As Color, ByVal enabled As Boolean, ByVal foreColor As Object, ByVal tag As Object, ByVal visible As Boolean)
+            Me.Image = image : Me.Content = text : Me.Description = If(description Is Nothing, Nothing, description.ToString())
+            Me.Value = value : Me.BackColor = backColor : Me.Enabled = enabled : Me.Tag = tag : Me.Visible = visible
+        End Sub
+        Public Property Image As Object
+        Public Property Content As String
+        Public Property Description As String
+        Public Property Value As Object
+        Public Property BackColor As Color
+        Public Property Enabled As Boolean = True
+        Public Property Tag As Object
+        Public Property Visible As Boolean = True
+        Public Overrides Function ToString() As String
+            Return If(Content, "")
+        End Function
+    End Class
+
+    ''' <summary>検索で一致した項目の一覧</summary>
+    Public Class MatchedComboItemCollection
+        Inherits List(Of ComboItem)
+    End Class
+
+    ''' <summary>入力欄を抜けるキーが押されたときの引数</summary>
+    Public Class KeyExitEventArgs
+        Inherits EventArgs
+        Public Sub New(ByVal key As ExitKeys)
+            Me.Key = key
+        End Sub
+        Public ReadOnly Property Key As ExitKeys
+        Public Property Cancel As Boolean
+    End Class
+
+    ''' <summary>文字が変わる前の引数(Cancel で変更を取り消し)</summary>
+    Public Class TextChangingEventArgs
+        Inherits EventArgs
+        Public Sub New(ByVal result As String)
+            Me.Result = result
+        End Sub
+        Public Property Result As String
+        Public Property Cancel As Boolean
+    End Class
+
+    ''' <summary>IME で確定した読み文字列</summary>
+    Public Class ResultStringEventArgs
+        Inherits EventArgs
+        Public Sub New(ByVal readString As String)
+            Me.ReadString = readString
+        End Sub
+        Public ReadOnly Property ReadString As String
+    End Class
+
+    ''' <summary>入力が書式に合わなかったときの引数</summary>
+    Public Class InvalidEventArgs
+        Inherits EventArgs
+        Public Property Cancel As Boolean
+    End Class
+
+    ''' <summary>IME の読み(ふりがな)を取得するコンポーネント</summary>
+    Public Class Ime
+        Inherits System.ComponentModel.Component
+        Public Event ResultString As EventHandler(Of ResultStringEventArgs)
+        ''' <summary>読み文字列を通知します</summary>
+        Public Sub OnResultString(ByVal sender As Object, ByVal readString As String)
+            RaiseEvent ResultString(sender, New ResultStringEventArgs(readString))
+        End Sub
+
+        Private ReadOnly m_Targets As New List(Of Control)()
+
+        ''' <summary>Whether typing into a control reports its reading through ResultString
+        ''' (the reading is the confirmed text itself here, as no IME reading is at hand)</summary>
+        Public Sub SetCausesImeEvent(ByVal control As Control, ByVal value As Boolean)
+            If control Is Nothing Then Return
+            If value AndAlso Not m_Targets.Contains(control) Then
+                m_Targets.Add(control)
+                AddHandler control.TextChanged, AddressOf Target_TextChanged
+            ElseIf Not value AndAlso m_Targets.Remove(control) Then
+                RemoveHandler control.TextChanged, AddressOf Target_TextChanged
+            End If
+        End Sub
+
+        Public Function GetCausesImeEvent(ByVal control As Control) As Boolean
+            Return m_Targets.Contains(control)
+        End Function
+
+        Private Sub Target_TextChanged(sender As Object, e As EventArgs)
+            Dim c As Control = DirectCast(sender, Control)
+            If c.Focused Then OnResultString(sender, c.Text)
+        End Sub
+    End Class
+
+
+    ''' <summary>入力欄の基底(テキストボックス)</summary>
+    Public Class EditBase
+        Inherits System.Windows.Forms.TextBox
+    End Class
+
+    ''' <summary>数値の入力欄(値は Decimal、未入力は Nothing)。派生クラスは値の持ち方を GetNumberValue/SetNumberValue で変えられます</summary>
+    Public Class Number
+        Inherits EditBase
+        Public Property Value As Object
+            Get
+                Return GetNumberValue()
+            End Get
+            Set(value As Object)
+                SetNumberValue(value)
+            End Set
+        End Property
+        Protected Overridable Function GetNumberValue() As Object
+            Dim d As Decimal
+            If Decimal.TryParse(Me.Text.Replace(",", ""), d) Then Return d
+            Return Nothing
+        End Function
+        Protected Overridable Sub SetNumberValue(ByVal value As Object)
+            Me.Text = If(value Is Nothing OrElse IsDBNull(value), "", value.ToString())
+        End Sub
+    End Class
+
+    ''' <summary>数値の入力書式(表示書式と同じ項目)</summary>
+    Public Class NumberFormat
+        Inherits NumberDisplayFormat
+        Public Sub New()
+        End Sub
+        Public Sub New(ByVal pattern As String, ByVal positivePrefix As String, ByVal positiveSuffix As String,
+                       ByVal negativePrefix As String, ByVal negativeSuffix As String, ByVal zero As String, ByVal nullText As String)
+            MyBase.New(pattern, positivePrefix, positiveSuffix, negativePrefix, negativeSuffix, zero, nullText)
+        End Sub
+    End Class
+
+    ''' <summary>リストの項目</summary>
+    Public Class ListItem
+        Public Sub New()
+        End Sub
+        Public Sub New(ByVal indent As Integer, ByVal image As Object, ByVal text As String, ByVal description As Object, ByVal value As Object,
+                       ByVal backColor As Color, ByVal enabled As Boolean, ByVal foreColor As Object, ByVal tag As Object, ByVal visible As Boolean, ByVal checked As Boolean)
+            Me.Image = image : Me.Text = text : Me.Description = If(description Is Nothing, Nothing, description.ToString())
+            Me.Value = value : Me.BackColor = backColor : Me.Enabled = enabled : Me.Tag = tag : Me.Visible = visible : Me.Checked = checked
+        End Sub
+        Public Property Image As Object
+        Public Property Text As String
+        Public Property Description As String
+        Public Property Value As Object
+        Public Property BackColor As Color
+        Public Property Enabled As Boolean = True
+        Public Property Tag As Object
+        Public Property Visible As Boolean = True
+        Public Property Checked As Boolean
+        Public Overrides Function ToString() As String
+            Return If(Text, "")
+        End Function
+    End Class
+
+    ''' <summary>文字の折り返し</summary>
+    Public Enum WrapMode
+        NoWrap = 0
+        WordWrap
+        CharWrap
+        Character
+        WordBreak
+    End Enum
+
+End Namespace

@@ -1,0 +1,166 @@
+' Stand-in for the Infragistics tree, tab and tool-tip types, written for this project from the
+' way its files call them (not the vendor's code). The tree derives from the Windows Forms TreeView,
+' the tab control from TabControl; the tool-tip manager uses a Windows Forms ToolTip.
+Namespace Infragistics.Win.UltraWinTree
+
+    Public Enum NodeStyle
+        [Default] = 0
+        Standard
+        CheckBox
+        OptionButton
+    End Enum
+
+    Public Enum SelectType
+        [Default] = 0
+        None
+        [Single]
+        Extended
+    End Enum
+
+    ''' <summary>Settings applied to the nodes of a tree or of a node.</summary>
+    Public Class Override
+        Public Property SelectionType As SelectType
+        Public Property NodeStyle As NodeStyle
+        Public Property NodeAppearance As Infragistics.Win.Appearance
+        Public Property ActiveNodeAppearance As Infragistics.Win.Appearance
+        Public Property SelectedNodeAppearance As Infragistics.Win.Appearance
+    End Class
+
+    Public Class UltraTreeOverride
+        Inherits Override
+    End Class
+
+    ''' <summary>Tree node with a key (its Name).</summary>
+    Public Class UltraTreeNode
+        Inherits System.Windows.Forms.TreeNode
+        Public Sub New()
+        End Sub
+        Public Sub New(ByVal key As String, ByVal text As String)
+            MyBase.New(text)
+            Me.Name = key
+        End Sub
+        Public Property Key As String
+            Get
+                Return Me.Name
+            End Get
+            Set(value As String)
+                Me.Name = value
+            End Set
+        End Property
+        Public Property Selected As Boolean
+            Get
+                Return Me.IsSelected
+            End Get
+            Set(value As Boolean)
+                If value AndAlso Me.TreeView IsNot Nothing Then Me.TreeView.SelectedNode = Me
+            End Set
+        End Property
+        Public Property Override As New Override()
+        Public Property CheckedState As CheckState
+            Get
+                Return If(Me.Checked, CheckState.Checked, CheckState.Unchecked)
+            End Get
+            Set(value As CheckState)
+                Me.Checked = (value = CheckState.Checked)
+            End Set
+        End Property
+    End Class
+
+    ''' <summary>Arguments of the event raised before a node is selected (Cancel keeps the old one).</summary>
+    Public Class BeforeSelectEventArgs
+        Inherits System.ComponentModel.CancelEventArgs
+        Public Sub New(ByVal newSelections As List(Of System.Windows.Forms.TreeNode))
+            Me.NewSelections = newSelections
+        End Sub
+        Public ReadOnly Property NewSelections As List(Of System.Windows.Forms.TreeNode)
+    End Class
+
+    ''' <summary>Tree view with keyed nodes, an active node and a cancellable BeforeSelect.</summary>
+    Public Class UltraTree
+        Inherits System.Windows.Forms.TreeView
+        Implements System.ComponentModel.ISupportInitialize
+
+        Public Shadows Event BeforeSelect(ByVal sender As Object, ByVal e As BeforeSelectEventArgs)
+
+        Public Property Override As New Override()
+
+        Public Property ActiveNode As System.Windows.Forms.TreeNode
+            Get
+                Return Me.SelectedNode
+            End Get
+            Set(value As System.Windows.Forms.TreeNode)
+                Me.SelectedNode = value
+            End Set
+        End Property
+
+        Public ReadOnly Property SelectedNodes As List(Of System.Windows.Forms.TreeNode)
+            Get
+                Dim l As New List(Of System.Windows.Forms.TreeNode)()
+                If Me.SelectedNode IsNot Nothing Then l.Add(Me.SelectedNode)
+                Return l
+            End Get
+        End Property
+
+        ''' <summary>Node with a key anywhere in the tree (Nothing if none)</summary>
+        Public Function GetNodeByKey(ByVal key As String) As System.Windows.Forms.TreeNode
+            Dim found As System.Windows.Forms.TreeNode() = Me.Nodes.Find(key, True)
+            Return If(found.Length > 0, found(0), Nothing)
+        End Function
+
+        Protected Overrides Sub OnBeforeSelect(e As TreeViewCancelEventArgs)
+            Dim args As New BeforeSelectEventArgs(New List(Of System.Windows.Forms.TreeNode)({e.Node}))
+            RaiseEvent BeforeSelect(Me, args)
+            e.Cancel = args.Cancel
+            MyBase.OnBeforeSelect(e)
+        End Sub
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+End Namespace
+
+Namespace Infragistics.Win.UltraWinToolTip
+
+    Public Class UltraToolTipInfo
+        Public Sub New()
+        End Sub
+        Public Sub New(ByVal toolTipText As String, ByVal toolTipImage As Infragistics.Win.ToolTipImage, ByVal toolTipTitle As String, ByVal enabled As Infragistics.Win.DefaultableBoolean)
+            Me.ToolTipText = toolTipText : Me.ToolTipImage = toolTipImage : Me.ToolTipTitle = toolTipTitle : Me.Enabled = enabled
+        End Sub
+        Public Property ToolTipText As String
+        Public Property ToolTipTitle As String
+        Public Property ToolTipImage As Infragistics.Win.ToolTipImage
+        Public Property Enabled As Infragistics.Win.DefaultableBoolean
+    End Class
+
+    ''' <summary>Shows the tool tip set for each control.</summary>
+    Public Class UltraToolTipManager
+        Inherits System.ComponentModel.Component
+        Private ReadOnly m_Tip As New ToolTip()
+        Private ReadOnly m_Infos As New Dictionary(Of Control, UltraToolTipInfo)()
+        Public Sub New()
+        End Sub
+        Public Sub New(ByVal container As System.ComponentModel.IContainer)
+            If container IsNot Nothing Then container.Add(Me)
+        End Sub
+        Public Property ContainingControl As ContainerControl
+        Public Property InitialDelay As Integer
+        Public Sub SetUltraToolTip(ByVal control As Control, ByVal info As UltraToolTipInfo)
+            m_Infos(control) = info
+            m_Tip.ToolTipTitle = If(info Is Nothing, "", info.ToolTipTitle)
+            m_Tip.SetToolTip(control, If(info Is Nothing OrElse info.Enabled = Infragistics.Win.DefaultableBoolean.False, "", info.ToolTipText))
+        End Sub
+        Public Function GetUltraToolTip(ByVal control As Control) As UltraToolTipInfo
+            Dim info As UltraToolTipInfo = Nothing
+            If Not m_Infos.TryGetValue(control, info) Then
+                info = New UltraToolTipInfo()
+                m_Infos(control) = info
+            End If
+            Return info
+        End Function
+    End Class
+
+End Namespace

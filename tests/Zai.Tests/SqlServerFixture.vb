@@ -1,0 +1,51 @@
+Imports System.IO
+Imports System.Threading
+
+''' <summary>
+''' Starts the SQL Server stand-in (stubs/SqlServer) on a fresh database made from db/schema.sql
+''' and db/seed.sql, on the port the program's Pap05DB setting names, and stops it at the end.
+''' </summary>
+Public Class SqlServerFixture
+    Implements IDisposable
+
+    Private ReadOnly server As Process
+
+    Public Sub New()
+        Dim root As String = RepositoryRoot()
+        Dim dbFile As String = Path.Combine(Path.GetTempPath(), "zai-tests-" & Guid.NewGuid().ToString("N") & ".db")
+        Dim builder As New System.Data.SqlClient.SqlConnectionStringBuilder(
+            Configuration.ConfigurationManager.ConnectionStrings("Pap05DB").ConnectionString)
+        Dim port As String = builder.DataSource.Split(","c)(1)
+        Dim dll As String = Directory.GetFiles(Path.Combine(root, "stubs", "SqlServer", "bin"), "SqlServerStandIn.dll", SearchOption.AllDirectories).
+            OrderByDescending(Function(f) File.GetLastWriteTimeUtc(f)).First()
+        Dim info As New ProcessStartInfo("dotnet", String.Format("""{0}"" --port {1} --db ""{2}"" --init ""{3}"" --init ""{4}""",
+            dll, port, dbFile, Path.Combine(root, "db", "schema.sql"), Path.Combine(root, "db", "seed.sql"))) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
+        server = Process.Start(info)
+        Dim ready As New ManualResetEventSlim()
+        AddHandler server.OutputDataReceived, Sub(s, e) If e.Data IsNot Nothing AndAlso e.Data.Contains("listening") Then ready.Set()
+        server.BeginOutputReadLine()
+        server.BeginErrorReadLine()
+        If Not ready.Wait(TimeSpan.FromSeconds(60)) Then Throw New InvalidOperationException("The SQL Server stand-in did not start.")
+    End Sub
+
+    ''' <summary>The checkout's top folder, found upwards from the test assembly.</summary>
+    Public Shared Function RepositoryRoot() As String
+        Dim dir As New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        Do Until File.Exists(Path.Combine(dir.FullName, "db", "schema.sql"))
+            dir = dir.Parent
+        Loop
+        Return dir.FullName
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Not server.HasExited Then server.Kill()
+        server.WaitForExit()
+    End Sub
+
+End Class
+
+<CollectionDefinition("Database")>
+Public Class DatabaseCollection
+    Implements ICollectionFixture(Of SqlServerFixture)
+End Class
