@@ -33,6 +33,8 @@ Public Module Program
         Dim komonsaki = New ZaiFwMenuLogicGW().GetCmmKomonsakiInfoData(context).M_CmmKomonsakiInfo(0)
         context.Komonsaki.KomonsakiID = komonsaki.KomonsakiID
         context.Komonsaki.Name = komonsaki.KomonsakiName
+        context.Komonsaki.FromJigyoNendo = CDate(komonsaki.FromJigyoNendo)
+        context.Komonsaki.ToJigyoNendo = CDate(komonsaki.ToJigyoNendo)
 
         Dim menu As New frmZaiFwMenu()
         menu.UserContext = context

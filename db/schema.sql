@@ -192,18 +192,35 @@ CREATE TABLE [M_CmmTorihikisaki] (
     CONSTRAINT [PK_M_CmmTorihikisaki] PRIMARY KEY ([JimushoID], [NaibuID], [InputNumber])
 );
 
--- M_CmmZaiKomonsakiBumonInfo: typed DataSet CmmZaiKomonsakiBumonInfoData.Designer.vb
+-- M_CmmZaiKomonsakiBumonInfo: typed DataSet CZaiBumonHaifuShukeiOutputData.Designer.vb
 CREATE TABLE [M_CmmZaiKomonsakiBumonInfo] (
+    [BumonCode] nvarchar(20) NULL,
+    [KyotsuhiBumon] nvarchar(100) NULL,
     [JimushoID] nvarchar(20) NOT NULL,
     [NaibuID] int NOT NULL,
     [BumonNaibuID] int NOT NULL,
-    [BumonCode] nvarchar(20) NULL,
-    [KyotsuhiBumon] nvarchar(100) NULL,
+    [JigyoKbn] int NULL,
     [SortNumber] int NULL,
     [BumonLevel] nvarchar(100) NULL,
     [ParentBumonNaibuID] int NULL,
-    [JigyoKbn] int NULL,
     [BumonName] nvarchar(100) NULL,
+    [RowVersion] timestamp,
+    [Furigana] nvarchar(100) NULL,
+    [HaifuGakuKbn] nvarchar(2) NULL,
+    [ProjectHaifuKijunCode] nvarchar(20) NULL,
+    [KamokuName] nvarchar(100) NULL,
+    [TogetsuKingaku1] nvarchar(100) NULL,
+    [RuikeiKingaku1] decimal(15,0) NULL,
+    [TogetsuKingaku2] nvarchar(100) NULL,
+    [RuikeiKingaku2] decimal(15,0) NULL,
+    [TogetsuKingaku3] nvarchar(100) NULL,
+    [RuikeiKingaku3] decimal(15,0) NULL,
+    [TogetsuKingaku4] nvarchar(100) NULL,
+    [RuikeiKingaku4] decimal(15,0) NULL,
+    [TogetsuKingaku5] nvarchar(100) NULL,
+    [RuikeiKingaku5] decimal(15,0) NULL,
+    [TogetsuKingaku6] nvarchar(100) NULL,
+    [RuikeiKingaku6] decimal(15,0) NULL,
     [MasterKbn] nvarchar(2) NULL,
     [TimeStampDate] datetime NULL,
     [ActionKbn] nvarchar(2) NULL,
@@ -239,9 +256,7 @@ CREATE TABLE [M_CmmZaiKomonsakiBumonInfo] (
     [BumonName5] nvarchar(100) NULL,
     [BumonName6] nvarchar(100) NULL,
     [JimushoName] nvarchar(100) NULL,
-    [HaifuGakuKbn] nvarchar(2) NULL,
     [SetteiKbn] nvarchar(2) NULL,
-    [Furigana] nvarchar(100) NULL,
     [InyoKamokuNaibuID] int NULL,
     [GyoKbn] int NULL,
     [KamokuTotalSeifuKbn] nvarchar(2) NULL,
@@ -264,7 +279,6 @@ CREATE TABLE [M_CmmZaiKomonsakiBumonInfo] (
     [HojoShiyoKbn] bit NULL,
     [KanseiDate] nvarchar(100) NULL,
     [DenpyoDate] datetime NULL,
-    [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL,
     CONSTRAINT [PK_M_CmmZaiKomonsakiBumonInfo] PRIMARY KEY ([JimushoID], [NaibuID], [BumonNaibuID])
@@ -625,7 +639,7 @@ CREATE TABLE [M_ZaiKaikeiDataExportShiji] (
     [NaibuID] int NULL,
     [Hyodai] nvarchar(100) NULL,
     [DataKbn] nvarchar(2) NULL,
-    [KessanShiwakeKbn] nvarchar(2) NULL,
+    [KessanShiwakeKbn] bit NULL,
     [MeisaiGokeiKbn] nvarchar(2) NULL,
     [OutputFileName] nvarchar(100) NULL,
     [KamokuCodeFrom] int NULL,
@@ -676,7 +690,7 @@ CREATE TABLE [M_ZaiKaikeiDataExportShijiShosai] (
     [LastUpdateTime] datetime NULL
 );
 
--- M_ZaiKaikeiDataExportShijiShosaiUser: columns from the SQL of ZaiKaikeiDataExportShijiShosaiUserDac.vb
+-- M_ZaiKaikeiDataExportShijiShosaiUser: typed DataSet ZaiKaikeiDataExportShijiShosaiUserData.Designer.vb
 CREATE TABLE [M_ZaiKaikeiDataExportShijiShosaiUser] (
     [JimushoID] nvarchar(20) NULL,
     [SerialNumber] int NULL,
@@ -990,10 +1004,13 @@ CREATE TABLE [M_ZaiUserSetteiMenu] (
     [LastUpdateTime] datetime NULL
 );
 
--- M_ZaiUserSetteiMenuUser: columns from the SQL of ZaiUserSetteiMenuUserDac.vb
+-- M_ZaiUserSetteiMenuUser: typed DataSet ZaiUserSetteiMenuUserData.Designer.vb
 CREATE TABLE [M_ZaiUserSetteiMenuUser] (
     [JimushoID] nvarchar(20) NULL,
     [UserID] nvarchar(20) NULL,
+    [MenuNumber] int NULL,
+    [SelectMenuNumber] int NULL,
+    [MenuID] nvarchar(100) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -1043,19 +1060,26 @@ CREATE TABLE [T_FwkQueryNotification] (
     [LastUpdateTime] datetime NULL
 );
 
--- T_ZaiGetsujiSelecterInfo: columns from the SQL of ZaiBunsanControlDac.vb, ZaiGetsujiSelecterInfoDac.vb
+-- T_ZaiGetsujiSelecterInfo: typed DataSet ZaiGetsujiSelecterInfoData.Designer.vb
 CREATE TABLE [T_ZaiGetsujiSelecterInfo] (
     [JimushoID] nvarchar(20) NULL,
     [NaibuID] int NULL,
     [UserID] nvarchar(20) NULL,
     [Tsukisu] int NULL,
+    [TsukiTsukisu] int NULL,
+    [ListScrollPositionX] int NULL,
+    [ListScrollPositionY] int NULL,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL,
     [RowVersion] timestamp
 );
 
--- T_ZaiShiwakeDenpyoInsert: columns from the SQL of ZaiBunsanControlDac.vb
+-- T_ZaiShiwakeDenpyoInsert: columns from the SQL of ZaiBunsanControlDac.vb, ZaiFw2ShiwakeDenpyoDac.vb (024)
 CREATE TABLE [T_ZaiShiwakeDenpyoInsert] (
+    [JimushoID] nvarchar(20) NULL,
+    [NaibuID] int NULL,
+    [RowVersionFrom] binary(8) NULL,
+    [RowVersionTo] binary(8) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -1125,7 +1149,7 @@ CREATE TABLE [T_ZaiShiwakeDenpyoTemp] (
 CREATE TABLE [T_ZaiTodayInvoiceInfo] (
     [JimushoID] nvarchar(20) NULL,
     [NaibuID] int NULL,
-    [RegistratedNumber] int NOT NULL,
+    [RegistratedNumber] nvarchar(20) NOT NULL,
     [UpdateDate] datetime NOT NULL,
     [Process] nvarchar(100) NULL,
     [Correct] nvarchar(100) NULL,
@@ -1133,6 +1157,7 @@ CREATE TABLE [T_ZaiTodayInvoiceInfo] (
     [DisposalDate] datetime NULL,
     [ExpireDate] datetime NULL,
     [Name] nvarchar(100) NULL,
+    [InvoiceNumber] nvarchar(20) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL,
@@ -1204,6 +1229,7 @@ CREATE TABLE [M_CmmJimushoInfo] (
 -- M_CmmJimushoShohyo: columns from the SQL of CmmJimushoShohyoDac.vb
 CREATE TABLE [M_CmmJimushoShohyo] (
     [JimushoID] nvarchar(20) NULL,
+    [ShohyoImage] varbinary(max) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -1214,6 +1240,8 @@ CREATE TABLE [M_CmmKomonsakiBank] (
     [JimushoID] nvarchar(20) NULL,
     [NaibuID] int NULL,
     [BankID] nvarchar(20) NULL,
+    [BankName] nvarchar(100) NULL,
+    [ShitenName] nvarchar(100) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -1335,6 +1363,7 @@ CREATE TABLE [M_CmmKomonsakiShohizeiTodokeInfo] (
 CREATE TABLE [M_CmmKomonsakiShohyo] (
     [JimushoID] nvarchar(20) NULL,
     [NaibuID] int NULL,
+    [ShohyoImage] varbinary(max) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -1438,6 +1467,10 @@ CREATE TABLE [M_ZaiBumonHaifuHassei] (
     [BumonNaibuID] int NULL,
     [KamokuNaibuID] int NULL,
     [KiKbn] nvarchar(2) NULL,
+    [HaifuHasseiGaku12KessanNashi] decimal(15,0) NULL,
+    [HaifuHasseiGaku12] decimal(15,0) NULL,
+    [HaifuHasseiGaku13KessanNashi] decimal(15,0) NULL,
+    [HaifuHasseiGaku13] decimal(15,0) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -1449,6 +1482,8 @@ CREATE TABLE [M_ZaiBumonHaifuShukei] (
     [NaibuID] int NULL,
     [BumonNaibuID] int NULL,
     [HaihusakiBumonNaibuID] int NULL,
+    [BumonCode] nvarchar(100) NULL,
+    [KyotsuhiBumon] nvarchar(100) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -1461,6 +1496,7 @@ CREATE TABLE [M_ZaiBumonHaifuritsu] (
     [BumonNaibuID] int NULL,
     [KamokuNaibuID] int NULL,
     [HaihusakiBumonNaibuID] int NULL,
+    [Haifuritsu] decimal(9,4) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -1474,6 +1510,14 @@ CREATE TABLE [M_ZaiBumonHojoKamokuZandaka] (
     [KamokuNaibuID] int NULL,
     [HojoNaibuID] int NULL,
     [KiKbn] nvarchar(2) NULL,
+    [KarikataHasseiGaku12KessanNashi] decimal(15,0) NULL,
+    [KashikataHasseiGaku12KessanNashi] decimal(15,0) NULL,
+    [KarikataHasseiGaku12] decimal(15,0) NULL,
+    [KashikataHasseiGaku12] decimal(15,0) NULL,
+    [KarikataHasseiGaku13KessanNashi] decimal(15,0) NULL,
+    [KashikataHasseiGaku13KessanNashi] decimal(15,0) NULL,
+    [KarikataHasseiGaku13] decimal(15,0) NULL,
+    [KashikataHasseiGaku13] decimal(15,0) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -1559,6 +1603,18 @@ CREATE TABLE [M_ZaiBumonYosan] (
     [BumonNaibuID] int NULL,
     [KamokuNaibuID] int NULL,
     [KiKbn] nvarchar(2) NULL,
+    [YosanGaku1] decimal(15,0) NULL,
+    [YosanGaku2] decimal(15,0) NULL,
+    [YosanGaku3] decimal(15,0) NULL,
+    [YosanGaku4] decimal(15,0) NULL,
+    [YosanGaku5] decimal(15,0) NULL,
+    [YosanGaku6] decimal(15,0) NULL,
+    [YosanGaku7] decimal(15,0) NULL,
+    [YosanGaku8] decimal(15,0) NULL,
+    [YosanGaku9] decimal(15,0) NULL,
+    [YosanGaku10] decimal(15,0) NULL,
+    [YosanGaku11] decimal(15,0) NULL,
+    [YosanGaku12] decimal(15,0) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -1749,6 +1805,10 @@ CREATE TABLE [M_ZaiCFKanjoKamoku] (
 CREATE TABLE [M_ZaiCFSagakuCheck] (
     [JimushoID] nvarchar(20) NULL,
     [Renban] int NULL,
+    [ChoseiInputKbn] nvarchar(2) NULL,
+    [ShikibetsuKamokuNaibuID] int NULL,
+    [KagenKbn] nvarchar(2) NULL,
+    [KishuKimatsuKbn] nvarchar(2) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -1762,6 +1822,12 @@ CREATE TABLE [M_ZaiCFZaimuZandaka] (
     [Renban] int NULL,
     [ShikibetsuKamokuKbn] nvarchar(2) NULL,
     [ShikibetsuKamokuNaibuID] int NULL,
+    [TogetsuZandaka] decimal(15,0) NULL,
+    [ZengetsuZandaka] decimal(15,0) NULL,
+    [KariHasseiGaku] decimal(15,0) NULL,
+    [KashiHasseiGaku] decimal(15,0) NULL,
+    [HojoNaibuID] int NULL,
+    [Kingaku] decimal(15,0) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -1773,6 +1839,8 @@ CREATE TABLE [M_ZaiCFZandaka] (
     [NaibuID] int NULL,
     [KiKbn] nvarchar(2) NULL,
     [CFKamokuNaibuID] int NULL,
+    [Zandaka] decimal(15,0) NULL,
+    [Kingaku] decimal(15,0) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -1783,6 +1851,7 @@ CREATE TABLE [M_ZaiChohyoHyoKbn] (
     [JimushoID] nvarchar(20) NULL,
     [ChohyoNumber] int NULL,
     [HyoKbn] nvarchar(2) NULL,
+    [HyoKbnName] nvarchar(100) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -1847,6 +1916,7 @@ CREATE TABLE [M_ZaiChohyoMishiyoKamokuCheckInfo] (
 CREATE TABLE [M_ZaiChohyoName] (
     [JimushoID] nvarchar(20) NULL,
     [ChohyoNumber] int NULL,
+    [ChohyoName] nvarchar(100) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -1924,11 +1994,13 @@ CREATE TABLE [M_ZaiColorDisplaySetting] (
     CONSTRAINT [PK_M_ZaiColorDisplaySetting] PRIMARY KEY ([JimushoID], [NaibuID])
 );
 
--- M_ZaiColorSetting: columns from the SQL of ZaiColorSettingDac.vb
+-- M_ZaiColorSetting: typed DataSet ZaiColorSettingData.Designer.vb
 CREATE TABLE [M_ZaiColorSetting] (
     [JimushoID] nvarchar(20) NULL,
     [ColorKbn] nvarchar(2) NULL,
     [KeyWord] nvarchar(100) NULL,
+    [Color] nvarchar(100) NULL,
+    [ExColor] int NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -1992,6 +2064,9 @@ CREATE TABLE [M_ZaiFintechBankFileMappingAccount] (
     [NaibuID] int NULL,
     [KamokuNaibuID] int NULL,
     [HojoNaibuID] int NULL,
+    [AccountID] nvarchar(20) NULL,
+    [AccountName] nvarchar(100) NULL,
+    [DataType] nvarchar(2) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -2000,6 +2075,9 @@ CREATE TABLE [M_ZaiFintechBankFileMappingAccount] (
 -- M_ZaiFintechHankanSeizoConvert: columns from the SQL of ZaiFintechHankanSeizoConvertDac.vb
 CREATE TABLE [M_ZaiFintechHankanSeizoConvert] (
     [JimushoID] nvarchar(20) NULL,
+    [YosoKbnSeizoHojin] nvarchar(100) NULL,
+    [YosoKbnSeizoKojin] nvarchar(100) NULL,
+    [YosoKbnSeizoKensetsu] decimal(15,0) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -2031,6 +2109,13 @@ CREATE TABLE [M_ZaiFintechMappingBank] (
     [BumonNaibuID] int NULL,
     [KamokuNaibuID] int NULL,
     [HojoNaibuID] int NULL,
+    [CategoryID] nvarchar(20) NULL,
+    [Renban] int NULL,
+    [TekiyoConditions] nvarchar(100) NULL,
+    [Tekiyo] nvarchar(100) NULL,
+    [GenreID] nvarchar(20) NULL,
+    [PlaceName] nvarchar(100) NULL,
+    [PlaceConditions] nvarchar(100) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -2045,6 +2130,20 @@ CREATE TABLE [M_ZaiFintechMappingBankFile] (
     [AccountKamokuNaibuID] int NULL,
     [HojoNaibuID] int NULL,
     [AccountHojoNaibuID] int NULL,
+    [InputKbn] nvarchar(2) NULL,
+    [ZeiritsuKbn] nvarchar(2) NULL,
+    [SeikyuKbn] nvarchar(2) NULL,
+    [Renban] int NULL,
+    [DataType] nvarchar(2) NULL,
+    [InOutKbn] bit NULL,
+    [Summary] nvarchar(100) NULL,
+    [SummaryConditions] nvarchar(100) NULL,
+    [Tekiyo] nvarchar(100) NULL,
+    [TekiyoConditions] nvarchar(100) NULL,
+    [RiyoStoreName] nvarchar(100) NULL,
+    [RiyoStoreConditions] nvarchar(100) NULL,
+    [TokureiName] nvarchar(100) NULL,
+    [KazeiKbn] int NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -2073,6 +2172,8 @@ CREATE TABLE [M_ZaiFintechMappingReceipt] (
 -- M_ZaiFintechYosoConvertBank: columns from the SQL of ZaiFintechYosoConvertBankDac.vb
 CREATE TABLE [M_ZaiFintechYosoConvertBank] (
     [JimushoID] nvarchar(20) NULL,
+    [CategoryID] nvarchar(20) NULL,
+    [GenreID] nvarchar(20) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -2162,6 +2263,7 @@ CREATE TABLE [M_ZaiFusen] (
     [SerialNumber] int NULL,
     [FusenColorKbn] nvarchar(2) NULL,
     [FusenText] nvarchar(400) NULL,
+    [FusenTitle] nvarchar(100) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -2230,6 +2332,7 @@ CREATE TABLE [M_ZaiHaifuKijun] (
     [NaibuID] int NULL,
     [BumonNaibuID] int NULL,
     [KamokuNaibuID] int NULL,
+    [HaifuKijunCode] nvarchar(100) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -2591,6 +2694,59 @@ CREATE TABLE [M_ZaiKamokuZandaka] (
     [NaibuID] int NULL,
     [KamokuNaibuID] int NULL,
     [KiKbn] nvarchar(2) NULL,
+    [KarikataHasseiGaku1KessanNashi] decimal(15,0) NULL,
+    [KashikataHasseiGaku1KessanNashi] decimal(15,0) NULL,
+    [KarikataHasseiGaku2KessanNashi] decimal(15,0) NULL,
+    [KashikataHasseiGaku2KessanNashi] decimal(15,0) NULL,
+    [KarikataHasseiGaku3KessanNashi] decimal(15,0) NULL,
+    [KashikataHasseiGaku3KessanNashi] decimal(15,0) NULL,
+    [KarikataHasseiGaku4KessanNashi] decimal(15,0) NULL,
+    [KashikataHasseiGaku4KessanNashi] decimal(15,0) NULL,
+    [KarikataHasseiGaku5KessanNashi] decimal(15,0) NULL,
+    [KashikataHasseiGaku5KessanNashi] decimal(15,0) NULL,
+    [KarikataHasseiGaku6KessanNashi] decimal(15,0) NULL,
+    [KashikataHasseiGaku6KessanNashi] decimal(15,0) NULL,
+    [KarikataHasseiGaku7KessanNashi] decimal(15,0) NULL,
+    [KashikataHasseiGaku7KessanNashi] decimal(15,0) NULL,
+    [KarikataHasseiGaku8KessanNashi] decimal(15,0) NULL,
+    [KashikataHasseiGaku8KessanNashi] decimal(15,0) NULL,
+    [KarikataHasseiGaku9KessanNashi] decimal(15,0) NULL,
+    [KashikataHasseiGaku9KessanNashi] decimal(15,0) NULL,
+    [KarikataHasseiGaku10KessanNashi] decimal(15,0) NULL,
+    [KashikataHasseiGaku10KessanNashi] decimal(15,0) NULL,
+    [KarikataHasseiGaku11KessanNashi] decimal(15,0) NULL,
+    [KashikataHasseiGaku11KessanNashi] decimal(15,0) NULL,
+    [KarikataHasseiGaku1] decimal(15,0) NULL,
+    [KashikataHasseiGaku1] decimal(15,0) NULL,
+    [KarikataHasseiGaku2] decimal(15,0) NULL,
+    [KashikataHasseiGaku2] decimal(15,0) NULL,
+    [KarikataHasseiGaku3] decimal(15,0) NULL,
+    [KashikataHasseiGaku3] decimal(15,0) NULL,
+    [KarikataHasseiGaku4] decimal(15,0) NULL,
+    [KashikataHasseiGaku4] decimal(15,0) NULL,
+    [KarikataHasseiGaku5] decimal(15,0) NULL,
+    [KashikataHasseiGaku5] decimal(15,0) NULL,
+    [KarikataHasseiGaku6] decimal(15,0) NULL,
+    [KashikataHasseiGaku6] decimal(15,0) NULL,
+    [KarikataHasseiGaku7] decimal(15,0) NULL,
+    [KashikataHasseiGaku7] decimal(15,0) NULL,
+    [KarikataHasseiGaku8] decimal(15,0) NULL,
+    [KashikataHasseiGaku8] decimal(15,0) NULL,
+    [KarikataHasseiGaku9] decimal(15,0) NULL,
+    [KashikataHasseiGaku9] decimal(15,0) NULL,
+    [KarikataHasseiGaku10] decimal(15,0) NULL,
+    [KashikataHasseiGaku10] decimal(15,0) NULL,
+    [KarikataHasseiGaku11] decimal(15,0) NULL,
+    [KashikataHasseiGaku11] decimal(15,0) NULL,
+    [KarikataHasseiGaku12KessanNashi] decimal(15,0) NULL,
+    [KashikataHasseiGaku12KessanNashi] decimal(15,0) NULL,
+    [KarikataHasseiGaku12] decimal(15,0) NULL,
+    [KashikataHasseiGaku12] decimal(15,0) NULL,
+    [KarikataHasseiGaku13KessanNashi] decimal(15,0) NULL,
+    [KashikataHasseiGaku13KessanNashi] decimal(15,0) NULL,
+    [KarikataHasseiGaku13] decimal(15,0) NULL,
+    [KashikataHasseiGaku13] decimal(15,0) NULL,
+    [KishuZandaka] decimal(15,0) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -2677,9 +2833,9 @@ CREATE TABLE [M_ZaiKazeiKbnGenpon] (
     [JimushoID] nvarchar(20) NULL,
     [NaibuID] int NULL,
     [JigyobunruiKbn] bit NULL,
-    [ShiwakeKazeiShiyoKbn] nvarchar(2) NULL,
+    [ShiwakeKazeiShiyoKbn] bit NULL,
     [ShiwakeKazeiName] nvarchar(100) NULL,
-    [KamokuKazeiShiyoKbn] nvarchar(2) NULL,
+    [KamokuKazeiShiyoKbn] bit NULL,
     [KamokuKazeiName] nvarchar(100) NULL,
     [HojoKazeiName] nvarchar(100) NULL,
     [KazeiKbn] int NULL,
@@ -2690,7 +2846,7 @@ CREATE TABLE [M_ZaiKazeiKbnGenpon] (
     [ShikibetsuKbn1] nvarchar(100) NULL,
     [ShikibetsuKbn2] nvarchar(100) NULL,
     [SortNumber] int NULL,
-    [HojoKazeiShiyoKbn] nvarchar(2) NULL,
+    [HojoKazeiShiyoKbn] bit NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -2963,6 +3119,12 @@ CREATE TABLE [M_ZaiKessanshoChukiDai] (
 CREATE TABLE [M_ZaiKessanshoChukiDaiGenpon] (
     [JimushoID] nvarchar(20) NULL,
     [DaiKomokuID] nvarchar(20) NULL,
+    [ItemKbn] nvarchar(2) NULL,
+    [DaiKomokuName] nvarchar(100) NULL,
+    [DaiKomokuInputKbn] nvarchar(2) NULL,
+    [OutputKbn] nvarchar(2) NULL,
+    [OutputKbnControlKbn] nvarchar(2) NULL,
+    [DisplayOrder] int NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -2992,6 +3154,12 @@ CREATE TABLE [M_ZaiKessanshoChukiShoGenpon] (
     [DaiKomokuID] nvarchar(20) NULL,
     [ShoKomokuID] nvarchar(20) NULL,
     [ItemKbn] nvarchar(2) NULL,
+    [ShoKomokuName] nvarchar(100) NULL,
+    [OutputKbn] nvarchar(2) NULL,
+    [OutputKbnControlKbn] nvarchar(2) NULL,
+    [ChukiNaiyo] nvarchar(100) NULL,
+    [RangaiKbn] nvarchar(2) NULL,
+    [DisplayOrder] int NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -3028,6 +3196,7 @@ CREATE TABLE [M_ZaiKessanshoKabunushi] (
 CREATE TABLE [M_ZaiKessanshoKabunushiGenpon] (
     [JimushoID] nvarchar(20) NULL,
     [Renban] int NULL,
+    [LineItemName] nvarchar(100) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -3092,6 +3261,7 @@ CREATE TABLE [M_ZaiKojMapList] (
     [JimushoID] nvarchar(20) NULL,
     [GyoshuKbn] nvarchar(2) NULL,
     [YosoKbn] nvarchar(2) NULL,
+    [IchiCode] nvarchar(100) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -3220,6 +3390,7 @@ CREATE TABLE [M_ZaiNikkeiHyoKamokuInfo] (
     [JimushoID] nvarchar(20) NULL,
     [NaibuID] int NULL,
     [KamokuNaibuID] int NULL,
+    [SortNumber] int NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -3301,6 +3472,11 @@ CREATE TABLE [M_ZaiOutputMargin] (
     [JimushoID] nvarchar(20) NULL,
     [NaibuID] int NULL,
     [ClassName] nvarchar(100) NULL,
+    [TrademarkKbn] nvarchar(2) NULL,
+    [TrademarkOutputKbn] nvarchar(2) NULL,
+    [TrademarkPosKbn] nvarchar(2) NULL,
+    [TimeStampOutputKbn] nvarchar(2) NULL,
+    [TimeStampPosKbn] nvarchar(2) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -3552,6 +3728,21 @@ CREATE TABLE [M_ZaiPrintYoyaku] (
     [JimushoID] nvarchar(20) NULL,
     [NaibuID] int NULL,
     [YoyakuGroupCode] nvarchar(20) NULL,
+    [SortNumber] int NULL,
+    [NumberOfCopy1] nvarchar(100) NULL,
+    [NumberOfCopy2] nvarchar(100) NULL,
+    [NumberOfCopy3] nvarchar(100) NULL,
+    [NumberOfCopy4] nvarchar(100) NULL,
+    [NumberOfCopy5] nvarchar(100) NULL,
+    [NumberOfCopy6] nvarchar(100) NULL,
+    [NumberOfCopy7] nvarchar(100) NULL,
+    [NumberOfCopy8] nvarchar(100) NULL,
+    [NumberOfCopy9] nvarchar(100) NULL,
+    [NumberOfCopy10] nvarchar(100) NULL,
+    [NumberOfCopy11] nvarchar(100) NULL,
+    [NumberOfCopy12] nvarchar(100) NULL,
+    [NumberOfCopy13] nvarchar(100) NULL,
+    [OutputStyleUIClassName] nvarchar(100) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -3632,6 +3823,7 @@ CREATE TABLE [M_ZaiProjectHaifuHassei] (
 CREATE TABLE [M_ZaiProjectHaifuRitsu] (
     [JimushoID] nvarchar(20) NULL,
     [NaibuID] int NULL,
+    [KiKbn] nvarchar(2) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -3702,6 +3894,7 @@ CREATE TABLE [M_ZaiReportCategory] (
     [JimushoID] nvarchar(20) NULL,
     [NaibuID] int NULL,
     [CategoryKbn] nvarchar(2) NULL,
+    [ColorKbn] nvarchar(2) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -3818,6 +4011,7 @@ CREATE TABLE [M_ZaiShikinGuriName] (
 CREATE TABLE [M_ZaiShiwakeDataExportKomoku] (
     [JimushoID] nvarchar(20) NULL,
     [ExportKomokuID] nvarchar(20) NULL,
+    [ExportKomokuName] nvarchar(100) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -4001,6 +4195,7 @@ CREATE TABLE [M_ZaiShzErrCheckTsukibetsuJokyo] (
     [NaibuID] int NULL,
     [KiKbn] nvarchar(2) NULL,
     [Tsukisu] int NULL,
+    [CheckUmu] nvarchar(100) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -4168,6 +4363,18 @@ CREATE TABLE [M_ZaiYosan] (
     [NaibuID] int NULL,
     [KamokuNaibuID] int NULL,
     [KiKbn] nvarchar(2) NULL,
+    [YosanGaku1] decimal(15,0) NULL,
+    [YosanGaku2] decimal(15,0) NULL,
+    [YosanGaku3] decimal(15,0) NULL,
+    [YosanGaku4] decimal(15,0) NULL,
+    [YosanGaku5] decimal(15,0) NULL,
+    [YosanGaku6] decimal(15,0) NULL,
+    [YosanGaku7] decimal(15,0) NULL,
+    [YosanGaku8] decimal(15,0) NULL,
+    [YosanGaku9] decimal(15,0) NULL,
+    [YosanGaku10] decimal(15,0) NULL,
+    [YosanGaku11] decimal(15,0) NULL,
+    [YosanGaku12] decimal(15,0) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -4227,6 +4434,8 @@ CREATE TABLE [M_ZaiZaimuInyoMapList] (
     [JimushoID] nvarchar(20) NULL,
     [KamokuTaikeiID] nvarchar(20) NULL,
     [YosoKbn] nvarchar(2) NULL,
+    [KamokuKijunCode] nvarchar(100) NULL,
+    [KamokuNaibuCode] nvarchar(100) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -4320,6 +4529,11 @@ CREATE TABLE [T_ZaiFusenTemp] (
     [JimushoID] nvarchar(20) NULL,
     [NaibuID] int NULL,
     [DenpyoKanriNumber] int NULL,
+    [DeleteKbn] bit NULL,
+    [FusenTitle] nvarchar(100) NULL,
+    [FusenText] nvarchar(100) NULL,
+    [SerialNumber] int NULL,
+    [FusenColorKbn] nvarchar(2) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL

@@ -273,15 +273,11 @@ Partial Public Class CZaiTsukisuData
     Partial Public Class C_ZaiTsukisuDataTable
         Inherits Global.System.Data.TypedTableBase(Of C_ZaiTsukisuRow)
         
-        Private columnTsuki As Global.System.Data.DataColumn
-        
         Private columnKiKbn As Global.System.Data.DataColumn
         
+        Private columnTsuki As Global.System.Data.DataColumn
+        
         Private columnSortNumber As Global.System.Data.DataColumn
-        
-        Private columnYukoKbn As Global.System.Data.DataColumn
-        
-        Private columnShiwakeInputUmu As Global.System.Data.DataColumn
         
         Private columnKikanFrom As Global.System.Data.DataColumn
         
@@ -289,73 +285,9 @@ Partial Public Class CZaiTsukisuData
         
         Private columnTsukisu As Global.System.Data.DataColumn
         
-        Private columnMinValue As Global.System.Data.DataColumn
+        Private columnYukoKbn As Global.System.Data.DataColumn
         
-        Private columnKbnNameItemID As Global.System.Data.DataColumn
-        
-        Private columnKbnNameItemName3 As Global.System.Data.DataColumn
-        
-        Private columnZeiritsuKbn As Global.System.Data.DataColumn
-        
-        Private columnZeiritsuInputNo As Global.System.Data.DataColumn
-        
-        Private columnInputSortNumber As Global.System.Data.DataColumn
-        
-        Private columnKamokuCode As Global.System.Data.DataColumn
-        
-        Private columnHyojiName As Global.System.Data.DataColumn
-        
-        Private columnNenYosanGaku As Global.System.Data.DataColumn
-        
-        Private columnSubtract As Global.System.Data.DataColumn
-        
-        Private columnUniqueKey As Global.System.Data.DataColumn
-        
-        Private columnImageFilePath As Global.System.Data.DataColumn
-        
-        Private columnDenpyoDate As Global.System.Data.DataColumn
-        
-        Private columnKariSeikyuKbn As Global.System.Data.DataColumn
-        
-        Private columnKashiSeikyuKbn As Global.System.Data.DataColumn
-        
-        Private columnKariKamokuNaibuID As Global.System.Data.DataColumn
-        
-        Private columnKashiKamokuNaibuID As Global.System.Data.DataColumn
-        
-        Private columnTokureiName As Global.System.Data.DataColumn
-        
-        Private columnKariHojoNaibuID As Global.System.Data.DataColumn
-        
-        Private columnKashiHojoNaibuID As Global.System.Data.DataColumn
-        
-        Private columnKariInputKbn As Global.System.Data.DataColumn
-        
-        Private columnKariZeiritsuKbn As Global.System.Data.DataColumn
-        
-        Private columnKariKazeiKbn As Global.System.Data.DataColumn
-        
-        Private columnKashiInputKbn As Global.System.Data.DataColumn
-        
-        Private columnKashiZeiritsuKbn As Global.System.Data.DataColumn
-        
-        Private columnKashiKazeiKbn As Global.System.Data.DataColumn
-        
-        Private columnZeikomiKingaku As Global.System.Data.DataColumn
-        
-        Private columnZeinukiKingaku As Global.System.Data.DataColumn
-        
-        Private columnZeigakuKingaku As Global.System.Data.DataColumn
-        
-        Private columnFurikaegozeinukiKingaku As Global.System.Data.DataColumn
-        
-        Private columnFurikaeshohizeiKingaku As Global.System.Data.DataColumn
-        
-        Private columnSonotaKingakku As Global.System.Data.DataColumn
-        
-        Private columnKazeiKbn As Global.System.Data.DataColumn
-        
-        Private columnIsAfterKeikasochi As Global.System.Data.DataColumn
+        Private columnShiwakeInputUmu As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -394,14 +326,6 @@ Partial Public Class CZaiTsukisuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property TsukiColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTsuki
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property KiKbnColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnKiKbn
@@ -410,25 +334,17 @@ Partial Public Class CZaiTsukisuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TsukiColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTsuki
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property SortNumberColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnSortNumber
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property YukoKbnColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnYukoKbn
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property ShiwakeInputUmuColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnShiwakeInputUmu
             End Get
         End Property
         
@@ -458,273 +374,17 @@ Partial Public Class CZaiTsukisuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property MinValueColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property YukoKbnColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnMinValue
+                Return Me.columnYukoKbn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property KbnNameItemIDColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property ShiwakeInputUmuColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnKbnNameItemID
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property KbnNameItemName3Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnKbnNameItemName3
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property ZeiritsuKbnColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnZeiritsuKbn
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property ZeiritsuInputNoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnZeiritsuInputNo
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property InputSortNumberColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnInputSortNumber
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property KamokuCodeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnKamokuCode
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property HyojiNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnHyojiName
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property NenYosanGakuColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNenYosanGaku
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property SubtractColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnSubtract
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property UniqueKeyColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnUniqueKey
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property ImageFilePathColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnImageFilePath
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property DenpyoDateColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDenpyoDate
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property KariSeikyuKbnColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnKariSeikyuKbn
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property KashiSeikyuKbnColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnKashiSeikyuKbn
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property KariKamokuNaibuIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnKariKamokuNaibuID
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property KashiKamokuNaibuIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnKashiKamokuNaibuID
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property TokureiNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTokureiName
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property KariHojoNaibuIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnKariHojoNaibuID
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property KashiHojoNaibuIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnKashiHojoNaibuID
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property KariInputKbnColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnKariInputKbn
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property KariZeiritsuKbnColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnKariZeiritsuKbn
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property KariKazeiKbnColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnKariKazeiKbn
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property KashiInputKbnColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnKashiInputKbn
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property KashiZeiritsuKbnColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnKashiZeiritsuKbn
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property KashiKazeiKbnColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnKashiKazeiKbn
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property ZeikomiKingakuColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnZeikomiKingaku
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property ZeinukiKingakuColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnZeinukiKingaku
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property ZeigakuKingakuColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnZeigakuKingaku
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property FurikaegozeinukiKingakuColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnFurikaegozeinukiKingaku
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property FurikaeshohizeiKingakuColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnFurikaeshohizeiKingaku
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property SonotaKingakkuColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnSonotaKingakku
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property KazeiKbnColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnKazeiKbn
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property IsAfterKeikasochiColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnIsAfterKeikasochi
+                Return Me.columnShiwakeInputUmu
             End Get
         End Property
         
@@ -765,9 +425,9 @@ Partial Public Class CZaiTsukisuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiTsukisuRow(ByVal Tsuki As Integer, ByVal KiKbn As String, ByVal SortNumber As Integer, ByVal YukoKbn As String, ByVal ShiwakeInputUmu As String, ByVal KikanFrom As String, ByVal KikanTo As String, ByVal Tsukisu As Integer, ByVal MinValue As String, ByVal KbnNameItemID As String, ByVal KbnNameItemName3 As String, ByVal ZeiritsuKbn As String, ByVal ZeiritsuInputNo As String, ByVal InputSortNumber As Integer, ByVal KamokuCode As Integer, ByVal HyojiName As String, ByVal NenYosanGaku As Decimal, ByVal Subtract As String, ByVal UniqueKey As String, ByVal ImageFilePath As String, ByVal DenpyoDate As Date, ByVal KariSeikyuKbn As String, ByVal KashiSeikyuKbn As String, ByVal KariKamokuNaibuID As Integer, ByVal KashiKamokuNaibuID As Integer, ByVal TokureiName As String, ByVal KariHojoNaibuID As Integer, ByVal KashiHojoNaibuID As Integer, ByVal KariInputKbn As String, ByVal KariZeiritsuKbn As String, ByVal KariKazeiKbn As Integer, ByVal KashiInputKbn As String, ByVal KashiZeiritsuKbn As String, ByVal KashiKazeiKbn As Integer, ByVal ZeikomiKingaku As Decimal, ByVal ZeinukiKingaku As Decimal, ByVal ZeigakuKingaku As Decimal, ByVal FurikaegozeinukiKingaku As Decimal, ByVal FurikaeshohizeiKingaku As Decimal, ByVal SonotaKingakku As Decimal, ByVal KazeiKbn As Integer, ByVal IsAfterKeikasochi As Boolean) As C_ZaiTsukisuRow
+        Public Overloads Function AddC_ZaiTsukisuRow(ByVal KiKbn As Integer, ByVal Tsuki As Integer, ByVal SortNumber As Integer, ByVal KikanFrom As Date, ByVal KikanTo As Date, ByVal Tsukisu As Integer, ByVal YukoKbn As Boolean, ByVal ShiwakeInputUmu As Boolean) As C_ZaiTsukisuRow
             Dim rowC_ZaiTsukisuRow As C_ZaiTsukisuRow = CType(Me.NewRow,C_ZaiTsukisuRow)
-            Dim columnValuesArray() As Object = New Object() {Tsuki, KiKbn, SortNumber, YukoKbn, ShiwakeInputUmu, KikanFrom, KikanTo, Tsukisu, MinValue, KbnNameItemID, KbnNameItemName3, ZeiritsuKbn, ZeiritsuInputNo, InputSortNumber, KamokuCode, HyojiName, NenYosanGaku, Subtract, UniqueKey, ImageFilePath, DenpyoDate, KariSeikyuKbn, KashiSeikyuKbn, KariKamokuNaibuID, KashiKamokuNaibuID, TokureiName, KariHojoNaibuID, KashiHojoNaibuID, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, ZeikomiKingaku, ZeinukiKingaku, ZeigakuKingaku, FurikaegozeinukiKingaku, FurikaeshohizeiKingaku, SonotaKingakku, KazeiKbn, IsAfterKeikasochi}
+            Dim columnValuesArray() As Object = New Object() {KiKbn, Tsuki, SortNumber, KikanFrom, KikanTo, Tsukisu, YukoKbn, ShiwakeInputUmu}
             rowC_ZaiTsukisuRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowC_ZaiTsukisuRow)
             Return rowC_ZaiTsukisuRow
@@ -775,8 +435,8 @@ Partial Public Class CZaiTsukisuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByTsukiKiKbnTsukisu(ByVal Tsuki As Integer, ByVal KiKbn As String, ByVal Tsukisu As Integer) As C_ZaiTsukisuRow
-            Return CType(Me.Rows.Find(New Object() {Tsuki, KiKbn, Tsukisu}),C_ZaiTsukisuRow)
+        Public Function FindByKiKbnTsukisuTsuki(ByVal KiKbn As Integer, ByVal Tsukisu As Integer, ByVal Tsuki As Integer) As C_ZaiTsukisuRow
+            Return CType(Me.Rows.Find(New Object() {KiKbn, Tsukisu, Tsuki}),C_ZaiTsukisuRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -796,141 +456,39 @@ Partial Public Class CZaiTsukisuData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
-            Me.columnTsuki = MyBase.Columns("Tsuki")
             Me.columnKiKbn = MyBase.Columns("KiKbn")
+            Me.columnTsuki = MyBase.Columns("Tsuki")
             Me.columnSortNumber = MyBase.Columns("SortNumber")
-            Me.columnYukoKbn = MyBase.Columns("YukoKbn")
-            Me.columnShiwakeInputUmu = MyBase.Columns("ShiwakeInputUmu")
             Me.columnKikanFrom = MyBase.Columns("KikanFrom")
             Me.columnKikanTo = MyBase.Columns("KikanTo")
             Me.columnTsukisu = MyBase.Columns("Tsukisu")
-            Me.columnMinValue = MyBase.Columns("MinValue")
-            Me.columnKbnNameItemID = MyBase.Columns("KbnNameItemID")
-            Me.columnKbnNameItemName3 = MyBase.Columns("KbnNameItemName3")
-            Me.columnZeiritsuKbn = MyBase.Columns("ZeiritsuKbn")
-            Me.columnZeiritsuInputNo = MyBase.Columns("ZeiritsuInputNo")
-            Me.columnInputSortNumber = MyBase.Columns("InputSortNumber")
-            Me.columnKamokuCode = MyBase.Columns("KamokuCode")
-            Me.columnHyojiName = MyBase.Columns("HyojiName")
-            Me.columnNenYosanGaku = MyBase.Columns("NenYosanGaku")
-            Me.columnSubtract = MyBase.Columns("Subtract")
-            Me.columnUniqueKey = MyBase.Columns("UniqueKey")
-            Me.columnImageFilePath = MyBase.Columns("ImageFilePath")
-            Me.columnDenpyoDate = MyBase.Columns("DenpyoDate")
-            Me.columnKariSeikyuKbn = MyBase.Columns("KariSeikyuKbn")
-            Me.columnKashiSeikyuKbn = MyBase.Columns("KashiSeikyuKbn")
-            Me.columnKariKamokuNaibuID = MyBase.Columns("KariKamokuNaibuID")
-            Me.columnKashiKamokuNaibuID = MyBase.Columns("KashiKamokuNaibuID")
-            Me.columnTokureiName = MyBase.Columns("TokureiName")
-            Me.columnKariHojoNaibuID = MyBase.Columns("KariHojoNaibuID")
-            Me.columnKashiHojoNaibuID = MyBase.Columns("KashiHojoNaibuID")
-            Me.columnKariInputKbn = MyBase.Columns("KariInputKbn")
-            Me.columnKariZeiritsuKbn = MyBase.Columns("KariZeiritsuKbn")
-            Me.columnKariKazeiKbn = MyBase.Columns("KariKazeiKbn")
-            Me.columnKashiInputKbn = MyBase.Columns("KashiInputKbn")
-            Me.columnKashiZeiritsuKbn = MyBase.Columns("KashiZeiritsuKbn")
-            Me.columnKashiKazeiKbn = MyBase.Columns("KashiKazeiKbn")
-            Me.columnZeikomiKingaku = MyBase.Columns("ZeikomiKingaku")
-            Me.columnZeinukiKingaku = MyBase.Columns("ZeinukiKingaku")
-            Me.columnZeigakuKingaku = MyBase.Columns("ZeigakuKingaku")
-            Me.columnFurikaegozeinukiKingaku = MyBase.Columns("FurikaegozeinukiKingaku")
-            Me.columnFurikaeshohizeiKingaku = MyBase.Columns("FurikaeshohizeiKingaku")
-            Me.columnSonotaKingakku = MyBase.Columns("SonotaKingakku")
-            Me.columnKazeiKbn = MyBase.Columns("KazeiKbn")
-            Me.columnIsAfterKeikasochi = MyBase.Columns("IsAfterKeikasochi")
+            Me.columnYukoKbn = MyBase.Columns("YukoKbn")
+            Me.columnShiwakeInputUmu = MyBase.Columns("ShiwakeInputUmu")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
+            Me.columnKiKbn = New Global.System.Data.DataColumn("KiKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKiKbn)
             Me.columnTsuki = New Global.System.Data.DataColumn("Tsuki", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsuki)
-            Me.columnKiKbn = New Global.System.Data.DataColumn("KiKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKiKbn)
             Me.columnSortNumber = New Global.System.Data.DataColumn("SortNumber", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSortNumber)
-            Me.columnYukoKbn = New Global.System.Data.DataColumn("YukoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnYukoKbn)
-            Me.columnShiwakeInputUmu = New Global.System.Data.DataColumn("ShiwakeInputUmu", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnShiwakeInputUmu)
-            Me.columnKikanFrom = New Global.System.Data.DataColumn("KikanFrom", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKikanFrom = New Global.System.Data.DataColumn("KikanFrom", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKikanFrom)
-            Me.columnKikanTo = New Global.System.Data.DataColumn("KikanTo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKikanTo = New Global.System.Data.DataColumn("KikanTo", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKikanTo)
             Me.columnTsukisu = New Global.System.Data.DataColumn("Tsukisu", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsukisu)
-            Me.columnMinValue = New Global.System.Data.DataColumn("MinValue", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnMinValue)
-            Me.columnKbnNameItemID = New Global.System.Data.DataColumn("KbnNameItemID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKbnNameItemID)
-            Me.columnKbnNameItemName3 = New Global.System.Data.DataColumn("KbnNameItemName3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKbnNameItemName3)
-            Me.columnZeiritsuKbn = New Global.System.Data.DataColumn("ZeiritsuKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnZeiritsuKbn)
-            Me.columnZeiritsuInputNo = New Global.System.Data.DataColumn("ZeiritsuInputNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnZeiritsuInputNo)
-            Me.columnInputSortNumber = New Global.System.Data.DataColumn("InputSortNumber", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnInputSortNumber)
-            Me.columnKamokuCode = New Global.System.Data.DataColumn("KamokuCode", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKamokuCode)
-            Me.columnHyojiName = New Global.System.Data.DataColumn("HyojiName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnHyojiName)
-            Me.columnNenYosanGaku = New Global.System.Data.DataColumn("NenYosanGaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNenYosanGaku)
-            Me.columnSubtract = New Global.System.Data.DataColumn("Subtract", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnSubtract)
-            Me.columnUniqueKey = New Global.System.Data.DataColumn("UniqueKey", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnUniqueKey)
-            Me.columnImageFilePath = New Global.System.Data.DataColumn("ImageFilePath", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnImageFilePath)
-            Me.columnDenpyoDate = New Global.System.Data.DataColumn("DenpyoDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDenpyoDate)
-            Me.columnKariSeikyuKbn = New Global.System.Data.DataColumn("KariSeikyuKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKariSeikyuKbn)
-            Me.columnKashiSeikyuKbn = New Global.System.Data.DataColumn("KashiSeikyuKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKashiSeikyuKbn)
-            Me.columnKariKamokuNaibuID = New Global.System.Data.DataColumn("KariKamokuNaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKariKamokuNaibuID)
-            Me.columnKashiKamokuNaibuID = New Global.System.Data.DataColumn("KashiKamokuNaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKashiKamokuNaibuID)
-            Me.columnTokureiName = New Global.System.Data.DataColumn("TokureiName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnTokureiName)
-            Me.columnKariHojoNaibuID = New Global.System.Data.DataColumn("KariHojoNaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKariHojoNaibuID)
-            Me.columnKashiHojoNaibuID = New Global.System.Data.DataColumn("KashiHojoNaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKashiHojoNaibuID)
-            Me.columnKariInputKbn = New Global.System.Data.DataColumn("KariInputKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKariInputKbn)
-            Me.columnKariZeiritsuKbn = New Global.System.Data.DataColumn("KariZeiritsuKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKariZeiritsuKbn)
-            Me.columnKariKazeiKbn = New Global.System.Data.DataColumn("KariKazeiKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKariKazeiKbn)
-            Me.columnKashiInputKbn = New Global.System.Data.DataColumn("KashiInputKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKashiInputKbn)
-            Me.columnKashiZeiritsuKbn = New Global.System.Data.DataColumn("KashiZeiritsuKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKashiZeiritsuKbn)
-            Me.columnKashiKazeiKbn = New Global.System.Data.DataColumn("KashiKazeiKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKashiKazeiKbn)
-            Me.columnZeikomiKingaku = New Global.System.Data.DataColumn("ZeikomiKingaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnZeikomiKingaku)
-            Me.columnZeinukiKingaku = New Global.System.Data.DataColumn("ZeinukiKingaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnZeinukiKingaku)
-            Me.columnZeigakuKingaku = New Global.System.Data.DataColumn("ZeigakuKingaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnZeigakuKingaku)
-            Me.columnFurikaegozeinukiKingaku = New Global.System.Data.DataColumn("FurikaegozeinukiKingaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnFurikaegozeinukiKingaku)
-            Me.columnFurikaeshohizeiKingaku = New Global.System.Data.DataColumn("FurikaeshohizeiKingaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnFurikaeshohizeiKingaku)
-            Me.columnSonotaKingakku = New Global.System.Data.DataColumn("SonotaKingakku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnSonotaKingakku)
-            Me.columnKazeiKbn = New Global.System.Data.DataColumn("KazeiKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKazeiKbn)
-            Me.columnIsAfterKeikasochi = New Global.System.Data.DataColumn("IsAfterKeikasochi", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnIsAfterKeikasochi)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnTsuki, Me.columnKiKbn, Me.columnTsukisu}, true))
-            Me.columnTsuki.AllowDBNull = false
+            Me.columnYukoKbn = New Global.System.Data.DataColumn("YukoKbn", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnYukoKbn)
+            Me.columnShiwakeInputUmu = New Global.System.Data.DataColumn("ShiwakeInputUmu", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShiwakeInputUmu)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnKiKbn, Me.columnTsukisu, Me.columnTsuki}, true))
             Me.columnKiKbn.AllowDBNull = false
             Me.columnTsukisu.AllowDBNull = false
+            Me.columnTsuki.AllowDBNull = false
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1073,6 +631,26 @@ Partial Public Class CZaiTsukisuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKiKbn() As Object
+            Get
+                Return Me(Me.tableC_ZaiTsukisu.KiKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTsukisu.KiKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KiKbn() As Integer
+            Get
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiTsukisu.KiKbnColumn.ColumnName))
+            End Get
+            Set
+                Me(Me.tableC_ZaiTsukisu.KiKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NTsuki() As Object
             Get
                 Return Me(Me.tableC_ZaiTsukisu.TsukiColumn.ColumnName)
@@ -1088,26 +666,6 @@ Partial Public Class CZaiTsukisuData
             End Get
             Set
                 Me(Me.tableC_ZaiTsukisu.TsukiColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NKiKbn() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.KiKbnColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KiKbnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property KiKbn() As String
-            Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisu.KiKbnColumn.ColumnName))
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KiKbnColumn.ColumnName) = value
             End Set
         End Property
         
@@ -1137,54 +695,6 @@ Partial Public Class CZaiTsukisuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NYukoKbn() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.YukoKbnColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.YukoKbnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property YukoKbn() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisu.YukoKbnColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'YukoKbn' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.YukoKbnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NShiwakeInputUmu() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.ShiwakeInputUmuColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.ShiwakeInputUmuColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property ShiwakeInputUmu() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisu.ShiwakeInputUmuColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'ShiwakeInputUmu' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.ShiwakeInputUmuColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NKikanFrom() As Object
             Get
                 Return Me(Me.tableC_ZaiTsukisu.KikanFromColumn.ColumnName)
@@ -1194,10 +704,10 @@ Partial Public Class CZaiTsukisuData
             End Set
         End Property
         
-        Public Property KikanFrom() As String
+        Public Property KikanFrom() As Date
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisu.KikanFromColumn.ColumnName))
+                    Return CType(Me(Me.tableC_ZaiTsukisu.KikanFromColumn.ColumnName),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'KikanFrom' の値は DBNull です。", e)
                 End Try
@@ -1218,10 +728,10 @@ Partial Public Class CZaiTsukisuData
             End Set
         End Property
         
-        Public Property KikanTo() As String
+        Public Property KikanTo() As Date
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisu.KikanToColumn.ColumnName))
+                    Return CType(Me(Me.tableC_ZaiTsukisu.KikanToColumn.ColumnName),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'KikanTo' の値は DBNull です。", e)
                 End Try
@@ -1253,817 +763,49 @@ Partial Public Class CZaiTsukisuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NMinValue() As Object
+        Public Property NYukoKbn() As Object
             Get
-                Return Me(Me.tableC_ZaiTsukisu.MinValueColumn.ColumnName)
+                Return Me(Me.tableC_ZaiTsukisu.YukoKbnColumn.ColumnName)
             End Get
             Set
-                Me(Me.tableC_ZaiTsukisu.MinValueColumn.ColumnName) = value
+                Me(Me.tableC_ZaiTsukisu.YukoKbnColumn.ColumnName) = value
             End Set
         End Property
         
-        Public Property MinValue() As String
+        Public Property YukoKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisu.MinValueColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableC_ZaiTsukisu.YukoKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'MinValue' の値は DBNull です。", e)
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'YukoKbn' の値は DBNull です。", e)
                 End Try
             End Get
             Set
-                Me(Me.tableC_ZaiTsukisu.MinValueColumn.ColumnName) = value
+                Me(Me.tableC_ZaiTsukisu.YukoKbnColumn.ColumnName) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NKbnNameItemID() As Object
+        Public Property NShiwakeInputUmu() As Object
             Get
-                Return Me(Me.tableC_ZaiTsukisu.KbnNameItemIDColumn.ColumnName)
+                Return Me(Me.tableC_ZaiTsukisu.ShiwakeInputUmuColumn.ColumnName)
             End Get
             Set
-                Me(Me.tableC_ZaiTsukisu.KbnNameItemIDColumn.ColumnName) = value
+                Me(Me.tableC_ZaiTsukisu.ShiwakeInputUmuColumn.ColumnName) = value
             End Set
         End Property
         
-        Public Property KbnNameItemID() As String
+        Public Property ShiwakeInputUmu() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisu.KbnNameItemIDColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableC_ZaiTsukisu.ShiwakeInputUmuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'KbnNameItemID' の値は DBNull です。", e)
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'ShiwakeInputUmu' の値は DBNull です。", e)
                 End Try
             End Get
             Set
-                Me(Me.tableC_ZaiTsukisu.KbnNameItemIDColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NKbnNameItemName3() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.KbnNameItemName3Column.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KbnNameItemName3Column.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property KbnNameItemName3() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisu.KbnNameItemName3Column.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'KbnNameItemName3' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KbnNameItemName3Column.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NZeiritsuKbn() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.ZeiritsuKbnColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.ZeiritsuKbnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property ZeiritsuKbn() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisu.ZeiritsuKbnColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'ZeiritsuKbn' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.ZeiritsuKbnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NZeiritsuInputNo() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.ZeiritsuInputNoColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.ZeiritsuInputNoColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property ZeiritsuInputNo() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisu.ZeiritsuInputNoColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'ZeiritsuInputNo' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.ZeiritsuInputNoColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NInputSortNumber() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.InputSortNumberColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.InputSortNumberColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property InputSortNumber() As Integer
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiTsukisu.InputSortNumberColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'InputSortNumber' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.InputSortNumberColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NKamokuCode() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.KamokuCodeColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KamokuCodeColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property KamokuCode() As Integer
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiTsukisu.KamokuCodeColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'KamokuCode' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KamokuCodeColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NHyojiName() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.HyojiNameColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.HyojiNameColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property HyojiName() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisu.HyojiNameColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'HyojiName' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.HyojiNameColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NNenYosanGaku() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.NenYosanGakuColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.NenYosanGakuColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property NenYosanGaku() As Decimal
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiTsukisu.NenYosanGakuColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'NenYosanGaku' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.NenYosanGakuColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NSubtract() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.SubtractColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.SubtractColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property Subtract() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisu.SubtractColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'Subtract' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.SubtractColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NUniqueKey() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.UniqueKeyColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.UniqueKeyColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property UniqueKey() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisu.UniqueKeyColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'UniqueKey' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.UniqueKeyColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NImageFilePath() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.ImageFilePathColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.ImageFilePathColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property ImageFilePath() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisu.ImageFilePathColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'ImageFilePath' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.ImageFilePathColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NDenpyoDate() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.DenpyoDateColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.DenpyoDateColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property DenpyoDate() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableC_ZaiTsukisu.DenpyoDateColumn.ColumnName),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'DenpyoDate' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.DenpyoDateColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NKariSeikyuKbn() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.KariSeikyuKbnColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KariSeikyuKbnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property KariSeikyuKbn() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisu.KariSeikyuKbnColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'KariSeikyuKbn' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KariSeikyuKbnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NKashiSeikyuKbn() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.KashiSeikyuKbnColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KashiSeikyuKbnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property KashiSeikyuKbn() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisu.KashiSeikyuKbnColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'KashiSeikyuKbn' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KashiSeikyuKbnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NKariKamokuNaibuID() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.KariKamokuNaibuIDColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KariKamokuNaibuIDColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property KariKamokuNaibuID() As Integer
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiTsukisu.KariKamokuNaibuIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'KariKamokuNaibuID' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KariKamokuNaibuIDColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NKashiKamokuNaibuID() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.KashiKamokuNaibuIDColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KashiKamokuNaibuIDColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property KashiKamokuNaibuID() As Integer
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiTsukisu.KashiKamokuNaibuIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'KashiKamokuNaibuID' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KashiKamokuNaibuIDColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NTokureiName() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.TokureiNameColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.TokureiNameColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property TokureiName() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisu.TokureiNameColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'TokureiName' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.TokureiNameColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NKariHojoNaibuID() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.KariHojoNaibuIDColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KariHojoNaibuIDColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property KariHojoNaibuID() As Integer
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiTsukisu.KariHojoNaibuIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'KariHojoNaibuID' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KariHojoNaibuIDColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NKashiHojoNaibuID() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.KashiHojoNaibuIDColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KashiHojoNaibuIDColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property KashiHojoNaibuID() As Integer
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiTsukisu.KashiHojoNaibuIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'KashiHojoNaibuID' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KashiHojoNaibuIDColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NKariInputKbn() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.KariInputKbnColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KariInputKbnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property KariInputKbn() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisu.KariInputKbnColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'KariInputKbn' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KariInputKbnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NKariZeiritsuKbn() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.KariZeiritsuKbnColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KariZeiritsuKbnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property KariZeiritsuKbn() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisu.KariZeiritsuKbnColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'KariZeiritsuKbn' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KariZeiritsuKbnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NKariKazeiKbn() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.KariKazeiKbnColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KariKazeiKbnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property KariKazeiKbn() As Integer
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiTsukisu.KariKazeiKbnColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'KariKazeiKbn' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KariKazeiKbnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NKashiInputKbn() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.KashiInputKbnColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KashiInputKbnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property KashiInputKbn() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisu.KashiInputKbnColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'KashiInputKbn' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KashiInputKbnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NKashiZeiritsuKbn() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.KashiZeiritsuKbnColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KashiZeiritsuKbnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property KashiZeiritsuKbn() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisu.KashiZeiritsuKbnColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'KashiZeiritsuKbn' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KashiZeiritsuKbnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NKashiKazeiKbn() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.KashiKazeiKbnColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KashiKazeiKbnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property KashiKazeiKbn() As Integer
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiTsukisu.KashiKazeiKbnColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'KashiKazeiKbn' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KashiKazeiKbnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NZeikomiKingaku() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.ZeikomiKingakuColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.ZeikomiKingakuColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property ZeikomiKingaku() As Decimal
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiTsukisu.ZeikomiKingakuColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'ZeikomiKingaku' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.ZeikomiKingakuColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NZeinukiKingaku() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.ZeinukiKingakuColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.ZeinukiKingakuColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property ZeinukiKingaku() As Decimal
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiTsukisu.ZeinukiKingakuColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'ZeinukiKingaku' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.ZeinukiKingakuColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NZeigakuKingaku() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.ZeigakuKingakuColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.ZeigakuKingakuColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property ZeigakuKingaku() As Decimal
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiTsukisu.ZeigakuKingakuColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'ZeigakuKingaku' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.ZeigakuKingakuColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NFurikaegozeinukiKingaku() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.FurikaegozeinukiKingakuColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.FurikaegozeinukiKingakuColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property FurikaegozeinukiKingaku() As Decimal
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiTsukisu.FurikaegozeinukiKingakuColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'FurikaegozeinukiKingaku' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.FurikaegozeinukiKingakuColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NFurikaeshohizeiKingaku() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.FurikaeshohizeiKingakuColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.FurikaeshohizeiKingakuColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property FurikaeshohizeiKingaku() As Decimal
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiTsukisu.FurikaeshohizeiKingakuColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'FurikaeshohizeiKingaku' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.FurikaeshohizeiKingakuColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NSonotaKingakku() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.SonotaKingakkuColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.SonotaKingakkuColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property SonotaKingakku() As Decimal
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiTsukisu.SonotaKingakkuColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'SonotaKingakku' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.SonotaKingakkuColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NKazeiKbn() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.KazeiKbnColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KazeiKbnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property KazeiKbn() As Integer
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiTsukisu.KazeiKbnColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'KazeiKbn' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.KazeiKbnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NIsAfterKeikasochi() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.IsAfterKeikasochiColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.IsAfterKeikasochiColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property IsAfterKeikasochi() As Boolean
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableC_ZaiTsukisu.IsAfterKeikasochiColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'IsAfterKeikasochi' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.IsAfterKeikasochiColumn.ColumnName) = value
+                Me(Me.tableC_ZaiTsukisu.ShiwakeInputUmuColumn.ColumnName) = value
             End Set
         End Property
         
@@ -2077,30 +819,6 @@ Partial Public Class CZaiTsukisuData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetSortNumberNull()
             Me(Me.tableC_ZaiTsukisu.SortNumberColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsYukoKbnNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.YukoKbnColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetYukoKbnNull()
-            Me(Me.tableC_ZaiTsukisu.YukoKbnColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsShiwakeInputUmuNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.ShiwakeInputUmuColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetShiwakeInputUmuNull()
-            Me(Me.tableC_ZaiTsukisu.ShiwakeInputUmuColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -2129,410 +847,26 @@ Partial Public Class CZaiTsukisuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsMinValueNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.MinValueColumn.ColumnName)
+        Public Function IsYukoKbnNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTsukisu.YukoKbnColumn.ColumnName)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetMinValueNull()
-            Me(Me.tableC_ZaiTsukisu.MinValueColumn.ColumnName) = Global.System.Convert.DBNull
+        Public Sub SetYukoKbnNull()
+            Me(Me.tableC_ZaiTsukisu.YukoKbnColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsKbnNameItemIDNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.KbnNameItemIDColumn.ColumnName)
+        Public Function IsShiwakeInputUmuNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTsukisu.ShiwakeInputUmuColumn.ColumnName)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetKbnNameItemIDNull()
-            Me(Me.tableC_ZaiTsukisu.KbnNameItemIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsKbnNameItemName3Null() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.KbnNameItemName3Column.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetKbnNameItemName3Null()
-            Me(Me.tableC_ZaiTsukisu.KbnNameItemName3Column.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsZeiritsuKbnNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.ZeiritsuKbnColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetZeiritsuKbnNull()
-            Me(Me.tableC_ZaiTsukisu.ZeiritsuKbnColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsZeiritsuInputNoNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.ZeiritsuInputNoColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetZeiritsuInputNoNull()
-            Me(Me.tableC_ZaiTsukisu.ZeiritsuInputNoColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsInputSortNumberNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.InputSortNumberColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetInputSortNumberNull()
-            Me(Me.tableC_ZaiTsukisu.InputSortNumberColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsKamokuCodeNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.KamokuCodeColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetKamokuCodeNull()
-            Me(Me.tableC_ZaiTsukisu.KamokuCodeColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsHyojiNameNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.HyojiNameColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetHyojiNameNull()
-            Me(Me.tableC_ZaiTsukisu.HyojiNameColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsNenYosanGakuNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.NenYosanGakuColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetNenYosanGakuNull()
-            Me(Me.tableC_ZaiTsukisu.NenYosanGakuColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsSubtractNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.SubtractColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetSubtractNull()
-            Me(Me.tableC_ZaiTsukisu.SubtractColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUniqueKeyNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.UniqueKeyColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUniqueKeyNull()
-            Me(Me.tableC_ZaiTsukisu.UniqueKeyColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsImageFilePathNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.ImageFilePathColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetImageFilePathNull()
-            Me(Me.tableC_ZaiTsukisu.ImageFilePathColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDenpyoDateNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.DenpyoDateColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDenpyoDateNull()
-            Me(Me.tableC_ZaiTsukisu.DenpyoDateColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsKariSeikyuKbnNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.KariSeikyuKbnColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetKariSeikyuKbnNull()
-            Me(Me.tableC_ZaiTsukisu.KariSeikyuKbnColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsKashiSeikyuKbnNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.KashiSeikyuKbnColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetKashiSeikyuKbnNull()
-            Me(Me.tableC_ZaiTsukisu.KashiSeikyuKbnColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsKariKamokuNaibuIDNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.KariKamokuNaibuIDColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetKariKamokuNaibuIDNull()
-            Me(Me.tableC_ZaiTsukisu.KariKamokuNaibuIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsKashiKamokuNaibuIDNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.KashiKamokuNaibuIDColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetKashiKamokuNaibuIDNull()
-            Me(Me.tableC_ZaiTsukisu.KashiKamokuNaibuIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsTokureiNameNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.TokureiNameColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetTokureiNameNull()
-            Me(Me.tableC_ZaiTsukisu.TokureiNameColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsKariHojoNaibuIDNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.KariHojoNaibuIDColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetKariHojoNaibuIDNull()
-            Me(Me.tableC_ZaiTsukisu.KariHojoNaibuIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsKashiHojoNaibuIDNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.KashiHojoNaibuIDColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetKashiHojoNaibuIDNull()
-            Me(Me.tableC_ZaiTsukisu.KashiHojoNaibuIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsKariInputKbnNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.KariInputKbnColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetKariInputKbnNull()
-            Me(Me.tableC_ZaiTsukisu.KariInputKbnColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsKariZeiritsuKbnNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.KariZeiritsuKbnColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetKariZeiritsuKbnNull()
-            Me(Me.tableC_ZaiTsukisu.KariZeiritsuKbnColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsKariKazeiKbnNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.KariKazeiKbnColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetKariKazeiKbnNull()
-            Me(Me.tableC_ZaiTsukisu.KariKazeiKbnColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsKashiInputKbnNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.KashiInputKbnColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetKashiInputKbnNull()
-            Me(Me.tableC_ZaiTsukisu.KashiInputKbnColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsKashiZeiritsuKbnNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.KashiZeiritsuKbnColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetKashiZeiritsuKbnNull()
-            Me(Me.tableC_ZaiTsukisu.KashiZeiritsuKbnColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsKashiKazeiKbnNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.KashiKazeiKbnColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetKashiKazeiKbnNull()
-            Me(Me.tableC_ZaiTsukisu.KashiKazeiKbnColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsZeikomiKingakuNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.ZeikomiKingakuColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetZeikomiKingakuNull()
-            Me(Me.tableC_ZaiTsukisu.ZeikomiKingakuColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsZeinukiKingakuNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.ZeinukiKingakuColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetZeinukiKingakuNull()
-            Me(Me.tableC_ZaiTsukisu.ZeinukiKingakuColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsZeigakuKingakuNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.ZeigakuKingakuColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetZeigakuKingakuNull()
-            Me(Me.tableC_ZaiTsukisu.ZeigakuKingakuColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsFurikaegozeinukiKingakuNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.FurikaegozeinukiKingakuColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetFurikaegozeinukiKingakuNull()
-            Me(Me.tableC_ZaiTsukisu.FurikaegozeinukiKingakuColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsFurikaeshohizeiKingakuNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.FurikaeshohizeiKingakuColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetFurikaeshohizeiKingakuNull()
-            Me(Me.tableC_ZaiTsukisu.FurikaeshohizeiKingakuColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsSonotaKingakkuNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.SonotaKingakkuColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetSonotaKingakkuNull()
-            Me(Me.tableC_ZaiTsukisu.SonotaKingakkuColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsKazeiKbnNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.KazeiKbnColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetKazeiKbnNull()
-            Me(Me.tableC_ZaiTsukisu.KazeiKbnColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsIsAfterKeikasochiNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.IsAfterKeikasochiColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetIsAfterKeikasochiNull()
-            Me(Me.tableC_ZaiTsukisu.IsAfterKeikasochiColumn.ColumnName) = Global.System.Convert.DBNull
+        Public Sub SetShiwakeInputUmuNull()
+            Me(Me.tableC_ZaiTsukisu.ShiwakeInputUmuColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

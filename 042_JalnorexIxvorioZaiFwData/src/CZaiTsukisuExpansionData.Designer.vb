@@ -287,6 +287,8 @@ Partial Public Class CZaiTsukisuExpansionData
         
         Private columnTsukisu As Global.System.Data.DataColumn
         
+        Private columnSortNumber As Global.System.Data.DataColumn
+        
         Private columnKakuteiTsukiStatus As Global.System.Data.DataColumn
         
         Private columnShiwakeInputsheetsStatus As Global.System.Data.DataColumn
@@ -384,6 +386,14 @@ Partial Public Class CZaiTsukisuExpansionData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SortNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSortNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property KakuteiTsukiStatusColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnKakuteiTsukiStatus
@@ -435,9 +445,9 @@ Partial Public Class CZaiTsukisuExpansionData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiTsukisuExpansionRow(ByVal KikanFrom As String, ByVal KikanTo As String, ByVal KiKbn As String, ByVal Tsuki As Integer, ByVal YukoKbn As String, ByVal ShiwakeInputUmu As String, ByVal Tsukisu As Integer, ByVal KakuteiTsukiStatus As String, ByVal ShiwakeInputsheetsStatus As String) As C_ZaiTsukisuExpansionRow
+        Public Overloads Function AddC_ZaiTsukisuExpansionRow(ByVal KikanFrom As Date, ByVal KikanTo As Date, ByVal KiKbn As Integer, ByVal Tsuki As Integer, ByVal YukoKbn As Boolean, ByVal ShiwakeInputUmu As Boolean, ByVal Tsukisu As Integer, ByVal SortNumber As Integer, ByVal KakuteiTsukiStatus As Boolean, ByVal ShiwakeInputsheetsStatus As Boolean) As C_ZaiTsukisuExpansionRow
             Dim rowC_ZaiTsukisuExpansionRow As C_ZaiTsukisuExpansionRow = CType(Me.NewRow,C_ZaiTsukisuExpansionRow)
-            Dim columnValuesArray() As Object = New Object() {KikanFrom, KikanTo, KiKbn, Tsuki, YukoKbn, ShiwakeInputUmu, Tsukisu, KakuteiTsukiStatus, ShiwakeInputsheetsStatus}
+            Dim columnValuesArray() As Object = New Object() {KikanFrom, KikanTo, KiKbn, Tsuki, YukoKbn, ShiwakeInputUmu, Tsukisu, SortNumber, KakuteiTsukiStatus, ShiwakeInputsheetsStatus}
             rowC_ZaiTsukisuExpansionRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowC_ZaiTsukisuExpansionRow)
             Return rowC_ZaiTsukisuExpansionRow
@@ -467,6 +477,7 @@ Partial Public Class CZaiTsukisuExpansionData
             Me.columnYukoKbn = MyBase.Columns("YukoKbn")
             Me.columnShiwakeInputUmu = MyBase.Columns("ShiwakeInputUmu")
             Me.columnTsukisu = MyBase.Columns("Tsukisu")
+            Me.columnSortNumber = MyBase.Columns("SortNumber")
             Me.columnKakuteiTsukiStatus = MyBase.Columns("KakuteiTsukiStatus")
             Me.columnShiwakeInputsheetsStatus = MyBase.Columns("ShiwakeInputsheetsStatus")
         End Sub
@@ -474,23 +485,25 @@ Partial Public Class CZaiTsukisuExpansionData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnKikanFrom = New Global.System.Data.DataColumn("KikanFrom", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKikanFrom = New Global.System.Data.DataColumn("KikanFrom", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKikanFrom)
-            Me.columnKikanTo = New Global.System.Data.DataColumn("KikanTo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKikanTo = New Global.System.Data.DataColumn("KikanTo", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKikanTo)
-            Me.columnKiKbn = New Global.System.Data.DataColumn("KiKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKiKbn = New Global.System.Data.DataColumn("KiKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKiKbn)
             Me.columnTsuki = New Global.System.Data.DataColumn("Tsuki", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsuki)
-            Me.columnYukoKbn = New Global.System.Data.DataColumn("YukoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnYukoKbn = New Global.System.Data.DataColumn("YukoKbn", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnYukoKbn)
-            Me.columnShiwakeInputUmu = New Global.System.Data.DataColumn("ShiwakeInputUmu", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShiwakeInputUmu = New Global.System.Data.DataColumn("ShiwakeInputUmu", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShiwakeInputUmu)
             Me.columnTsukisu = New Global.System.Data.DataColumn("Tsukisu", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsukisu)
-            Me.columnKakuteiTsukiStatus = New Global.System.Data.DataColumn("KakuteiTsukiStatus", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSortNumber = New Global.System.Data.DataColumn("SortNumber", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSortNumber)
+            Me.columnKakuteiTsukiStatus = New Global.System.Data.DataColumn("KakuteiTsukiStatus", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKakuteiTsukiStatus)
-            Me.columnShiwakeInputsheetsStatus = New Global.System.Data.DataColumn("ShiwakeInputsheetsStatus", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShiwakeInputsheetsStatus = New Global.System.Data.DataColumn("ShiwakeInputsheetsStatus", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShiwakeInputsheetsStatus)
         End Sub
         
@@ -643,10 +656,10 @@ Partial Public Class CZaiTsukisuExpansionData
             End Set
         End Property
         
-        Public Property KikanFrom() As String
+        Public Property KikanFrom() As Date
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisuExpansion.KikanFromColumn.ColumnName))
+                    Return CType(Me(Me.tableC_ZaiTsukisuExpansion.KikanFromColumn.ColumnName),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisuExpansion' にある列 'KikanFrom' の値は DBNull です。", e)
                 End Try
@@ -667,10 +680,10 @@ Partial Public Class CZaiTsukisuExpansionData
             End Set
         End Property
         
-        Public Property KikanTo() As String
+        Public Property KikanTo() As Date
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisuExpansion.KikanToColumn.ColumnName))
+                    Return CType(Me(Me.tableC_ZaiTsukisuExpansion.KikanToColumn.ColumnName),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisuExpansion' にある列 'KikanTo' の値は DBNull です。", e)
                 End Try
@@ -691,10 +704,10 @@ Partial Public Class CZaiTsukisuExpansionData
             End Set
         End Property
         
-        Public Property KiKbn() As String
+        Public Property KiKbn() As Integer
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisuExpansion.KiKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiTsukisuExpansion.KiKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisuExpansion' にある列 'KiKbn' の値は DBNull です。", e)
                 End Try
@@ -739,10 +752,10 @@ Partial Public Class CZaiTsukisuExpansionData
             End Set
         End Property
         
-        Public Property YukoKbn() As String
+        Public Property YukoKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisuExpansion.YukoKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableC_ZaiTsukisuExpansion.YukoKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisuExpansion' にある列 'YukoKbn' の値は DBNull です。", e)
                 End Try
@@ -763,10 +776,10 @@ Partial Public Class CZaiTsukisuExpansionData
             End Set
         End Property
         
-        Public Property ShiwakeInputUmu() As String
+        Public Property ShiwakeInputUmu() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisuExpansion.ShiwakeInputUmuColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableC_ZaiTsukisuExpansion.ShiwakeInputUmuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisuExpansion' にある列 'ShiwakeInputUmu' の値は DBNull です。", e)
                 End Try
@@ -802,6 +815,30 @@ Partial Public Class CZaiTsukisuExpansionData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NSortNumber() As Object
+            Get
+                Return Me(Me.tableC_ZaiTsukisuExpansion.SortNumberColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTsukisuExpansion.SortNumberColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property SortNumber() As Integer
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiTsukisuExpansion.SortNumberColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisuExpansion' にある列 'SortNumber' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTsukisuExpansion.SortNumberColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NKakuteiTsukiStatus() As Object
             Get
                 Return Me(Me.tableC_ZaiTsukisuExpansion.KakuteiTsukiStatusColumn.ColumnName)
@@ -811,10 +848,10 @@ Partial Public Class CZaiTsukisuExpansionData
             End Set
         End Property
         
-        Public Property KakuteiTsukiStatus() As String
+        Public Property KakuteiTsukiStatus() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisuExpansion.KakuteiTsukiStatusColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableC_ZaiTsukisuExpansion.KakuteiTsukiStatusColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisuExpansion' にある列 'KakuteiTsukiStatus' の値は DBNull です。", e)
                 End Try
@@ -835,10 +872,10 @@ Partial Public Class CZaiTsukisuExpansionData
             End Set
         End Property
         
-        Public Property ShiwakeInputsheetsStatus() As String
+        Public Property ShiwakeInputsheetsStatus() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukisuExpansion.ShiwakeInputsheetsStatusColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableC_ZaiTsukisuExpansion.ShiwakeInputsheetsStatusColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisuExpansion' にある列 'ShiwakeInputsheetsStatus' の値は DBNull です。", e)
                 End Try
@@ -930,6 +967,18 @@ Partial Public Class CZaiTsukisuExpansionData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetTsukisuNull()
             Me(Me.tableC_ZaiTsukisuExpansion.TsukisuColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsSortNumberNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTsukisuExpansion.SortNumberColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetSortNumberNull()
+            Me(Me.tableC_ZaiTsukisuExpansion.SortNumberColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

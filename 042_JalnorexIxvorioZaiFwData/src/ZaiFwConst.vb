@@ -221,6 +221,19 @@ Public Class ZaiFwConst
     Public Const ZeiritsuKbnUnKnown = "9"
 
     ''' <summary>
+    ''' 処理区分（0:仕訳 1:科目 2:補助 3:細目保持）, compared as text with the shoriKbn of the tax category lists.
+    ''' </summary>
+    Public Const ShoriKbnShiwake As String = "0"
+    Public Const ShoriKbnKamoku As String = "1"
+    Public Const ShoriKbnHojo As String = "2"
+    Public Const ShoriKbnSaimokuHoji As String = "3"
+
+    ''' <summary>
+    ''' Index of the tax-category option in the option licence array (element 2).
+    ''' </summary>
+    Public Const OP_KazeiKbn As Integer = 2
+
+    ''' <summary>
     ''' 特定の課税区分を表す定数を定義します。
     ''' </summary>
     Public MustInherit Class Invoice
@@ -304,6 +317,27 @@ Public Class ZaiFwConst
         ''' 仕訳スタッカーガイドコンポーネントに対する番号を表す定数を定義します。
         ''' </summary>
         ShiwakeStackerGuide = 13
+        ' Names used by the journal input screens for the same guides.
+        Kamoku = 0
+        HojoKamoku = 1
+        ZaiFwShiwakeHojoGuide = 1
+        Bumon = 2
+        InputKbn = 3
+        Shohizei = 4
+        Kaze = 5
+        SeikyuKbn = 6
+        RensoTekiyo = 7
+        KeyTekiyo = 8
+        CodeTekiyo = 9
+        TannitsuJisho = 10
+        FurikaeJisho = 11
+        Torihikisaki = 12
+        ShiwakeStacker = 13
+        ' The consumption tax guide in its four modes (ShohizeiKbn 0 to 3).
+        ShohizeiUchizei = 14
+        ShohizeiSotozeiIriguchi = 15
+        ShohizeiSotozeiDeguchi = 16
+        ShohizeiZeinuki = 17
     End Enum
 
     ''' <summary>
@@ -685,6 +719,9 @@ Public Class ZaiFwConst
         KamokuZandaka = 3
         YosanhiRengetsu = 4
         YojitsuHikaku = 5
+        NikiHikakuShisankin = 1
+        NikiHikakuShisankin2 = 2
+        YosanJissekiHikaku = 5
     End Enum
 
     ''' <summary>
@@ -696,6 +733,7 @@ Public Class ZaiFwConst
         Bumon = 1
         Project = 2
         All = 3
+        PjAndStaff = 3
     End Enum
 
     ''' <summary>
@@ -731,6 +769,17 @@ Public Class ZaiFwConst
         Blue = 3
         All = 8
         NoColor = 9
+        ' Names for the same colours used by the sticky-note button and the search conditions.
+        YellowGreen = 0
+        Green = 0
+        Pink = 1
+        LightYellow = 2
+        SkyBlue = 3
+        AllColor = 8
+        NotAppoint = 9
+        NonColor = 9
+        ' The note was peeled off.
+        Del = 10
     End Enum
 
     ''' <summary>
@@ -744,6 +793,15 @@ Public Class ZaiFwConst
         KansetsuhiWarning_Pattern0 = 14471935
         KansetsuhiWarning_Pattern1 = 14214392
         KansetsuhiWarning_Pattern2 = 11258560
+        ShohizeiKazeiKbn40 = 14745599
+        ShohizeiKazeiKbn50 = 16777116
+        ShohizeiKazeiKbn60 = 16758465
+        KAZEI_KBN_40 = 14745599
+        KAZEI_KBN_50 = 16777116
+        KAZEI_KBN_60 = 16758465
+        ColorPattern_44 = 14745599
+        ColorPattern_45 = 16777116
+        ColorPattern_46 = 16758465
     End Enum
 
     ''' <summary>
@@ -785,10 +843,24 @@ Public Class ZaiFwConst
         Yokuki = 0
         Toki = 1
         TokiMiman = 9
+        ' The settlement months after the year end (13 and on), the same period as Yokuki.
+        Kessan = 0
+        Yokki = 0
+        KianTsu = 0
+        NewKi = 0
+        TOUKI = 1
+        TsukiTsu = 1
+        Mikai = 2
+        Kbn_None = 10
+        [Flag] = 11
+        ZenkiOrToki = 12
+        SystemUseKi = 13
+        ChoneKeikasochi = 14
+        カレント期 = 15
     End Enum
 
     ''' <summary>
-    ''' Numbered 0 to 15 without gaps; append new members at the end so existing numbers stay
+    ''' Numbered 0 to 16 without gaps; append new members at the end so existing numbers stay
     ''' unchanged.
     ''' </summary>
     Public Enum UpdateMaster As Integer
@@ -808,6 +880,9 @@ Public Class ZaiFwConst
         KakuninMark = 13
         KakuteiTsuki = 14
         Shiwake = 15
+        M_ZaiBunsanControl = 16
+        確定 = 14
+        仕訳 = 15
     End Enum
 
 End Class

@@ -10,6 +10,8 @@ Public Class ZaiFwSeikyuKbnData
 	''' Code reads as 0 when unset.
 	''' </summary>
 	Public Property Code() As Integer
+	Public Property ControlNo() As Integer
+	Public Property SeikyuCode() As String = String.Empty
 	Public Property HyojiName() As String = String.Empty
 	Public Property Name() As String = String.Empty
 

@@ -585,7 +585,7 @@ Partial Public Class ZaiKaikeiDataExportShijiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiKaikeiDataExportShijiRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal Hyodai As String, ByVal DataKbn As String, ByVal KessanShiwakeKbn As String, ByVal MeisaiGokeiKbn As String, ByVal OutputFileName As String, ByVal KamokuCodeFrom As Integer, ByVal HojoCodeFrom As String, ByVal KamokuCodeTo As Integer, ByVal HojoCodeTo As String, ByVal SerialNumber As Integer, ByVal SortNumber As Integer, ByVal ShosaiSerialNumber As Integer, ByVal BumonCode As String, ByVal DataType As String, ByVal NendoKbn As String, ByVal TsukisuKbn As String, ByVal ZengetsuKbn As String, ByVal KomokuName As String, ByVal UserID As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiKaikeiDataExportShijiRow
+        Public Overloads Function AddM_ZaiKaikeiDataExportShijiRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal Hyodai As String, ByVal DataKbn As String, ByVal KessanShiwakeKbn As Boolean, ByVal MeisaiGokeiKbn As String, ByVal OutputFileName As String, ByVal KamokuCodeFrom As Integer, ByVal HojoCodeFrom As String, ByVal KamokuCodeTo As Integer, ByVal HojoCodeTo As String, ByVal SerialNumber As Integer, ByVal SortNumber As Integer, ByVal ShosaiSerialNumber As Integer, ByVal BumonCode As String, ByVal DataType As String, ByVal NendoKbn As String, ByVal TsukisuKbn As String, ByVal ZengetsuKbn As String, ByVal KomokuName As String, ByVal UserID As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiKaikeiDataExportShijiRow
             Dim rowM_ZaiKaikeiDataExportShijiRow As M_ZaiKaikeiDataExportShijiRow = CType(Me.NewRow,M_ZaiKaikeiDataExportShijiRow)
             Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, Hyodai, DataKbn, KessanShiwakeKbn, MeisaiGokeiKbn, OutputFileName, KamokuCodeFrom, HojoCodeFrom, KamokuCodeTo, HojoCodeTo, SerialNumber, SortNumber, ShosaiSerialNumber, BumonCode, DataType, NendoKbn, TsukisuKbn, ZengetsuKbn, KomokuName, UserID, RowVersion, LastUpdateUserID, LastUpdateTime}
             rowM_ZaiKaikeiDataExportShijiRow.ItemArray = columnValuesArray
@@ -653,7 +653,7 @@ Partial Public Class ZaiKaikeiDataExportShijiData
             MyBase.Columns.Add(Me.columnHyodai)
             Me.columnDataKbn = New Global.System.Data.DataColumn("DataKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDataKbn)
-            Me.columnKessanShiwakeKbn = New Global.System.Data.DataColumn("KessanShiwakeKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKessanShiwakeKbn = New Global.System.Data.DataColumn("KessanShiwakeKbn", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKessanShiwakeKbn)
             Me.columnMeisaiGokeiKbn = New Global.System.Data.DataColumn("MeisaiGokeiKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMeisaiGokeiKbn)
@@ -939,10 +939,10 @@ Partial Public Class ZaiKaikeiDataExportShijiData
             End Set
         End Property
         
-        Public Property KessanShiwakeKbn() As String
+        Public Property KessanShiwakeKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKaikeiDataExportShiji.KessanShiwakeKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_ZaiKaikeiDataExportShiji.KessanShiwakeKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKaikeiDataExportShiji' にある列 'KessanShiwakeKbn' の値は DBNull です。", e)
                 End Try

@@ -545,7 +545,7 @@ Partial Public Class ZaiKazeiKbnGenponData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiKazeiKbnGenponRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal JigyobunruiKbn As Boolean, ByVal ShiwakeKazeiShiyoKbn As String, ByVal ShiwakeKazeiName As String, ByVal KamokuKazeiShiyoKbn As String, ByVal KamokuKazeiName As String, ByVal HojoKazeiName As String, ByVal KazeiKbn As Integer, ByVal KazeiYukoKbn As String, ByVal SeikyuYukoKbn As String, ByVal HyojiName1 As String, ByVal HyojiName2 As String, ByVal ShikibetsuKbn1 As String, ByVal ShikibetsuKbn2 As String, ByVal SortNumber As Integer, ByVal HojoKazeiShiyoKbn As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiKazeiKbnGenponRow
+        Public Overloads Function AddM_ZaiKazeiKbnGenponRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal JigyobunruiKbn As Boolean, ByVal ShiwakeKazeiShiyoKbn As Boolean, ByVal ShiwakeKazeiName As String, ByVal KamokuKazeiShiyoKbn As Boolean, ByVal KamokuKazeiName As String, ByVal HojoKazeiName As String, ByVal KazeiKbn As Integer, ByVal KazeiYukoKbn As String, ByVal SeikyuYukoKbn As String, ByVal HyojiName1 As String, ByVal HyojiName2 As String, ByVal ShikibetsuKbn1 As String, ByVal ShikibetsuKbn2 As String, ByVal SortNumber As Integer, ByVal HojoKazeiShiyoKbn As Boolean, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiKazeiKbnGenponRow
             Dim rowM_ZaiKazeiKbnGenponRow As M_ZaiKazeiKbnGenponRow = CType(Me.NewRow,M_ZaiKazeiKbnGenponRow)
             Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, JigyobunruiKbn, ShiwakeKazeiShiyoKbn, ShiwakeKazeiName, KamokuKazeiShiyoKbn, KamokuKazeiName, HojoKazeiName, KazeiKbn, KazeiYukoKbn, SeikyuYukoKbn, HyojiName1, HyojiName2, ShikibetsuKbn1, ShikibetsuKbn2, SortNumber, HojoKazeiShiyoKbn, RowVersion, LastUpdateUserID, LastUpdateTime}
             rowM_ZaiKazeiKbnGenponRow.ItemArray = columnValuesArray
@@ -601,11 +601,11 @@ Partial Public Class ZaiKazeiKbnGenponData
             MyBase.Columns.Add(Me.columnNaibuID)
             Me.columnJigyobunruiKbn = New Global.System.Data.DataColumn("JigyobunruiKbn", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnJigyobunruiKbn)
-            Me.columnShiwakeKazeiShiyoKbn = New Global.System.Data.DataColumn("ShiwakeKazeiShiyoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShiwakeKazeiShiyoKbn = New Global.System.Data.DataColumn("ShiwakeKazeiShiyoKbn", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShiwakeKazeiShiyoKbn)
             Me.columnShiwakeKazeiName = New Global.System.Data.DataColumn("ShiwakeKazeiName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShiwakeKazeiName)
-            Me.columnKamokuKazeiShiyoKbn = New Global.System.Data.DataColumn("KamokuKazeiShiyoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKamokuKazeiShiyoKbn = New Global.System.Data.DataColumn("KamokuKazeiShiyoKbn", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamokuKazeiShiyoKbn)
             Me.columnKamokuKazeiName = New Global.System.Data.DataColumn("KamokuKazeiName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamokuKazeiName)
@@ -627,7 +627,7 @@ Partial Public Class ZaiKazeiKbnGenponData
             MyBase.Columns.Add(Me.columnShikibetsuKbn2)
             Me.columnSortNumber = New Global.System.Data.DataColumn("SortNumber", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSortNumber)
-            Me.columnHojoKazeiShiyoKbn = New Global.System.Data.DataColumn("HojoKazeiShiyoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnHojoKazeiShiyoKbn = New Global.System.Data.DataColumn("HojoKazeiShiyoKbn", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHojoKazeiShiyoKbn)
             Me.columnRowVersion = New Global.System.Data.DataColumn("RowVersion", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRowVersion)
@@ -858,10 +858,10 @@ Partial Public Class ZaiKazeiKbnGenponData
             End Set
         End Property
         
-        Public Property ShiwakeKazeiShiyoKbn() As String
+        Public Property ShiwakeKazeiShiyoKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKazeiKbnGenpon.ShiwakeKazeiShiyoKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_ZaiKazeiKbnGenpon.ShiwakeKazeiShiyoKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKazeiKbnGenpon' にある列 'ShiwakeKazeiShiyoKbn' の値は DBNull です。", e)
                 End Try
@@ -906,10 +906,10 @@ Partial Public Class ZaiKazeiKbnGenponData
             End Set
         End Property
         
-        Public Property KamokuKazeiShiyoKbn() As String
+        Public Property KamokuKazeiShiyoKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKazeiKbnGenpon.KamokuKazeiShiyoKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_ZaiKazeiKbnGenpon.KamokuKazeiShiyoKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKazeiKbnGenpon' にある列 'KamokuKazeiShiyoKbn' の値は DBNull です。", e)
                 End Try
@@ -1170,10 +1170,10 @@ Partial Public Class ZaiKazeiKbnGenponData
             End Set
         End Property
         
-        Public Property HojoKazeiShiyoKbn() As String
+        Public Property HojoKazeiShiyoKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKazeiKbnGenpon.HojoKazeiShiyoKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_ZaiKazeiKbnGenpon.HojoKazeiShiyoKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKazeiKbnGenpon' にある列 'HojoKazeiShiyoKbn' の値は DBNull です。", e)
                 End Try

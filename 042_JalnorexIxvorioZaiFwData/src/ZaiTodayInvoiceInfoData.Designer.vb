@@ -293,6 +293,8 @@ Partial Public Class ZaiTodayInvoiceInfoData
         
         Private columnName As Global.System.Data.DataColumn
         
+        Private columnInvoiceNumber As Global.System.Data.DataColumn
+        
         Private columnRowVersion As Global.System.Data.DataColumn
         
         Private columnLastUpdateUserID As Global.System.Data.DataColumn
@@ -416,6 +418,14 @@ Partial Public Class ZaiTodayInvoiceInfoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property InvoiceNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInvoiceNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property RowVersionColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnRowVersion
@@ -475,9 +485,9 @@ Partial Public Class ZaiTodayInvoiceInfoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddT_ZaiTodayInvoiceInfoRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal RegistratedNumber As Integer, ByVal UpdateDate As Date, ByVal Process As String, ByVal Correct As String, ByVal RegistrationDate As Date, ByVal DisposalDate As Date, ByVal ExpireDate As Date, ByVal Name As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As T_ZaiTodayInvoiceInfoRow
+        Public Overloads Function AddT_ZaiTodayInvoiceInfoRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal RegistratedNumber As String, ByVal UpdateDate As Date, ByVal Process As String, ByVal Correct As String, ByVal RegistrationDate As Date, ByVal DisposalDate As Date, ByVal ExpireDate As Date, ByVal Name As String, ByVal InvoiceNumber As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As T_ZaiTodayInvoiceInfoRow
             Dim rowT_ZaiTodayInvoiceInfoRow As T_ZaiTodayInvoiceInfoRow = CType(Me.NewRow,T_ZaiTodayInvoiceInfoRow)
-            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, RegistratedNumber, UpdateDate, Process, Correct, RegistrationDate, DisposalDate, ExpireDate, Name, RowVersion, LastUpdateUserID, LastUpdateTime}
+            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, RegistratedNumber, UpdateDate, Process, Correct, RegistrationDate, DisposalDate, ExpireDate, Name, InvoiceNumber, RowVersion, LastUpdateUserID, LastUpdateTime}
             rowT_ZaiTodayInvoiceInfoRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowT_ZaiTodayInvoiceInfoRow)
             Return rowT_ZaiTodayInvoiceInfoRow
@@ -485,7 +495,7 @@ Partial Public Class ZaiTodayInvoiceInfoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByRegistratedNumberUpdateDate(ByVal RegistratedNumber As Integer, ByVal UpdateDate As Date) As T_ZaiTodayInvoiceInfoRow
+        Public Function FindByRegistratedNumberUpdateDate(ByVal RegistratedNumber As String, ByVal UpdateDate As Date) As T_ZaiTodayInvoiceInfoRow
             Return CType(Me.Rows.Find(New Object() {RegistratedNumber, UpdateDate}),T_ZaiTodayInvoiceInfoRow)
         End Function
         
@@ -516,6 +526,7 @@ Partial Public Class ZaiTodayInvoiceInfoData
             Me.columnDisposalDate = MyBase.Columns("DisposalDate")
             Me.columnExpireDate = MyBase.Columns("ExpireDate")
             Me.columnName = MyBase.Columns("Name")
+            Me.columnInvoiceNumber = MyBase.Columns("InvoiceNumber")
             Me.columnRowVersion = MyBase.Columns("RowVersion")
             Me.columnLastUpdateUserID = MyBase.Columns("LastUpdateUserID")
             Me.columnLastUpdateTime = MyBase.Columns("LastUpdateTime")
@@ -528,7 +539,7 @@ Partial Public Class ZaiTodayInvoiceInfoData
             MyBase.Columns.Add(Me.columnJimushoID)
             Me.columnNaibuID = New Global.System.Data.DataColumn("NaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNaibuID)
-            Me.columnRegistratedNumber = New Global.System.Data.DataColumn("RegistratedNumber", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnRegistratedNumber = New Global.System.Data.DataColumn("RegistratedNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRegistratedNumber)
             Me.columnUpdateDate = New Global.System.Data.DataColumn("UpdateDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUpdateDate)
@@ -544,6 +555,8 @@ Partial Public Class ZaiTodayInvoiceInfoData
             MyBase.Columns.Add(Me.columnExpireDate)
             Me.columnName = New Global.System.Data.DataColumn("Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnName)
+            Me.columnInvoiceNumber = New Global.System.Data.DataColumn("InvoiceNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInvoiceNumber)
             Me.columnRowVersion = New Global.System.Data.DataColumn("RowVersion", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRowVersion)
             Me.columnLastUpdateUserID = New Global.System.Data.DataColumn("LastUpdateUserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -752,9 +765,9 @@ Partial Public Class ZaiTodayInvoiceInfoData
             End Set
         End Property
         
-        Public Property RegistratedNumber() As Integer
+        Public Property RegistratedNumber() As String
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableT_ZaiTodayInvoiceInfo.RegistratedNumberColumn.ColumnName))
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableT_ZaiTodayInvoiceInfo.RegistratedNumberColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableT_ZaiTodayInvoiceInfo.RegistratedNumberColumn.ColumnName) = value
@@ -927,6 +940,30 @@ Partial Public Class ZaiTodayInvoiceInfoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NInvoiceNumber() As Object
+            Get
+                Return Me(Me.tableT_ZaiTodayInvoiceInfo.InvoiceNumberColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_ZaiTodayInvoiceInfo.InvoiceNumberColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property InvoiceNumber() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableT_ZaiTodayInvoiceInfo.InvoiceNumberColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_ZaiTodayInvoiceInfo' にある列 'InvoiceNumber' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_ZaiTodayInvoiceInfo.InvoiceNumberColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NRowVersion() As Object
             Get
                 Return Me(Me.tableT_ZaiTodayInvoiceInfo.RowVersionColumn.ColumnName)
@@ -1091,6 +1128,18 @@ Partial Public Class ZaiTodayInvoiceInfoData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetNameNull()
             Me(Me.tableT_ZaiTodayInvoiceInfo.NameColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsInvoiceNumberNull() As Boolean
+            Return Me.IsNull(Me.tableT_ZaiTodayInvoiceInfo.InvoiceNumberColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetInvoiceNumberNull()
+            Me(Me.tableT_ZaiTodayInvoiceInfo.InvoiceNumberColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -846,7 +846,7 @@ Partial Public Class ZaiFwImplantGuideKeyTekiyo
         Dim isNotShowSeikyuKbn As Boolean = Not Not (ZaiFwUIUtil.GetSeikyuKbnDspKbn(Me.myParent.ShiwakeInputBaseDataHolder) = "0")
 
         ' 課税区分ＯＰや請求書区分使用しない場合はメソッドを抜ける
-        If Not ZaiFwUIUtil.IsUseableSeikyuKbnKazeiKbnOption(Me.myParent.OptionLicense) AndAlso isNotShowSeikyuKbn Then Exit Sub
+        If Not ZaiFwUIUtil.IsUseableSeikyuKbnKazeiKbnOption(Me.myParent.ShiwakeInputBaseDataHolder.OptionLicense) AndAlso isNotShowSeikyuKbn Then Exit Sub
 
         '消費税／課税区分ごとに色を設定する
         If Me.m_KazeiKbnOutputKbn.Equals("1") Then

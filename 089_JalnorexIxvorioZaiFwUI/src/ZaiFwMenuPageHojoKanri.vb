@@ -1,7 +1,7 @@
 Imports Framework.Data
 Imports Framework.UI
 Imports Framework.UI.Forms
-Imports Infragistics.Win.UltraWinEditors
+Imports Infragistic = Infragistics.Win.UltraWinEditors
 Imports Jalnorex.Ixvorio.Framework.Data
 Imports Jalnorex.Ixvorio.Framework.Library.Attribute
 Imports Jalnorex.Ixvorio.Framework.Library

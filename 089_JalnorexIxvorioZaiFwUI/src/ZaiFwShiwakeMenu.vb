@@ -761,7 +761,7 @@ Partial Public Class ZaiFwShiwakeMenu
         Else
             ' Any caller form that is not a frmZaiFwShiwakeInputBase must be a frmZaiFwFormBase,
             ' or DirectCast throws InvalidCastException.
-            With DirectCast(MyBase.GetForm, frmZaiFwFormBase).DataHolder
+            With DirectCast(DirectCast(MyBase.GetForm, frmZaiFwFormBase).DataHolder, ZaiFwShiwakeInputBaseDataHolder)
                 m_MenuBarData = .MenuBarData
                 m_SystemKbn = .SystemKbn
                 m_MainInputKbn = .MainInputKbn

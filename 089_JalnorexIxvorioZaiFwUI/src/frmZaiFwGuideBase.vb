@@ -2,7 +2,7 @@ Imports Jalnorex.Ixvorio.Framework.UI
 ''' <summary>
 ''' myDesigner hides the guide settings that each derived guide sets in code.
 ''' </summary>
-<System.ComponentModel.Designer(GetType(myDesigner))> _
+<System.ComponentModel.Designer(GetType(frmZaiFwGuideBase.myDesigner))> _
 <Framework.Library.Attribute.ClassVersionAttribute("13.1.0")> _
 Public Class frmZaiFwGuideBase
     Inherits JalnorexGuide2

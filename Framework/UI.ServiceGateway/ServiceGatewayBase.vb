@@ -21,6 +21,9 @@ Namespace Jalnorex.Ixvorio.Framework.UI.ServiceGateway
         ''' <summary>このゲートウェイが呼び出すビジネスロジックのインスタンス（初回呼び出しで生成）</summary>
         Private m_Logic As Object
 
+        ''' <summary>ゲートウェイの型ごとに共有するビジネスロジックのインスタンス（ReuseInvoke 用）</summary>
+        Private Shared ReadOnly s_SharedLogics As New Dictionary(Of Type, Object)
+
         ''' <summary>
         ''' ビジネスロジックのメソッドを呼び出す
         ''' </summary>
@@ -29,11 +32,35 @@ Namespace Jalnorex.Ixvorio.Framework.UI.ServiceGateway
         ''' <param name="args">残りの引数</param>
         ''' <returns>メソッドの戻り値</returns>
         Protected Function Invoke(ByVal userContext As UserContextData, ByVal methodName As String, ByVal ParamArray args() As Object) As Object
+            Return CallLogic(GetLogic(), userContext, methodName, args)
+        End Function
+
+        ''' <summary>
+        ''' ビジネスロジックのメソッドを、同じ型のゲートウェイすべてで共有するインスタンスで呼び出す
+        ''' （ロジックが保持する取得結果を、ゲートウェイを作り直しても使い回す）
+        ''' </summary>
+        ''' <param name="userContext">ユーザーコンテキスト（メソッドの第1引数になる）</param>
+        ''' <param name="methodName">メソッド名</param>
+        ''' <param name="args">残りの引数</param>
+        ''' <returns>メソッドの戻り値</returns>
+        Protected Function ReuseInvoke(ByVal userContext As UserContextData, ByVal methodName As String, ByVal ParamArray args() As Object) As Object
+            Dim logic As Object = Nothing
+            SyncLock s_SharedLogics
+                If Not s_SharedLogics.TryGetValue(Me.GetType(), logic) Then
+                    logic = Activator.CreateInstance(FindLogicType(Me.GetType()))
+                    s_SharedLogics.Add(Me.GetType(), logic)
+                End If
+            End SyncLock
+            Return CallLogic(logic, userContext, methodName, args)
+        End Function
+
+        ''' <summary>ユーザーコンテキストを第1引数にしてロジックのメソッドを呼び出す</summary>
+        Private Shared Function CallLogic(ByVal logic As Object, ByVal userContext As UserContextData, ByVal methodName As String, ByVal args() As Object) As Object
             If args Is Nothing Then args = New Object() {Nothing}
             Dim allArgs(args.Length) As Object
             allArgs(0) = userContext
             Array.Copy(args, 0, allArgs, 1, args.Length)
-            Dim result As Object = NewLateBinding.LateCall(GetLogic(), Nothing, methodName, allArgs, Nothing, Nothing, Nothing, False)
+            Dim result As Object = NewLateBinding.LateCall(logic, Nothing, methodName, allArgs, Nothing, Nothing, Nothing, False)
             ' ByRef 引数で書き戻された値を呼び出し元の配列へ返す
             Array.Copy(allArgs, 1, args, 0, args.Length)
             Return result

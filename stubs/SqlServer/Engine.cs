@@ -51,11 +51,10 @@ namespace SqlServerStandIn
             int done = inProc ? 0xFF : 0xFD;
             try
             {
-                var statements = SqlRewrite.Split(SqlRewrite.StripDbo(SqlRewrite.Tokenize(text)));
-                for (int i = 0; i < statements.Count; i++)
+                var statements = Blocks(SqlRewrite.Split(SqlRewrite.StripDbo(SqlRewrite.Tokenize(text))));
+                bool One(Action run)
                 {
-                    int more = inProc || i < statements.Count - 1 ? TokenWriter.DoneMore : 0;
-                    try { Statement(statements[i], w, done, more); }
+                    try { run(); return true; }
                     catch (AttentionException)
                     {
                         if (tranCount > 0 && raw.sqlite3_get_autocommit(db) != 0) EndTransaction(w, 10);
@@ -71,6 +70,41 @@ namespace SqlServerStandIn
                         return false;
                     }
                 }
+                if (statements.Any(IsFlow))
+                {
+                    // IF ... [ELSE ...] and BEGIN ... END blocks: the statements run one by one, then a final DONE.
+                    bool Unit(ref int i, bool run)
+                    {
+                        var st = statements[i++];
+                        if (st[0].Is("IF"))
+                        {
+                            bool cond = false;
+                            var e = new List<Tok> { new Tok(K.Word, "CASE"), new Tok(K.Word, "WHEN") };
+                            e.AddRange(st.Skip(1));
+                            e.AddRange(new[] { new Tok(K.Word, "THEN"), new Tok(K.Num, "1"), new Tok(K.Word, "ELSE"), new Tok(K.Num, "0"), new Tok(K.Word, "END") });
+                            if (run && !One(() => cond = Convert.ToInt64(Eval(e)) == 1)) return false;
+                            if (i < statements.Count && !Unit(ref i, run && cond)) return false;
+                            if (i < statements.Count && statements[i].Count == 1 && statements[i][0].Is("ELSE")) { i++; return Unit(ref i, run && !cond); }
+                            return true;
+                        }
+                        if (IsFlow(st))
+                        {
+                            while (i < statements.Count && !(statements[i].Count == 1 && statements[i][0].Is("END")))
+                                if (!Unit(ref i, run)) return false;
+                            i++;
+                            return true;
+                        }
+                        return !run || One(() => Statement(st, w, done, TokenWriter.DoneMore));
+                    }
+                    for (int i = 0; i < statements.Count;) if (!Unit(ref i, true)) return false;
+                    if (!inProc) w.Done(done, 0, 0, 0);
+                    return true;
+                }
+                for (int i = 0; i < statements.Count; i++)
+                {
+                    int more = inProc || i < statements.Count - 1 ? TokenWriter.DoneMore : 0;
+                    if (!One(() => Statement(statements[i], w, done, more))) return false;
+                }
                 if (statements.Count == 0 && !inProc) w.Done(done, 0, 0, 0);
                 return true;
             }
@@ -79,6 +113,29 @@ namespace SqlServerStandIn
                 foreach (var t in tableVars) Run("DROP TABLE IF EXISTS temp.\"" + t + "\"", false);
                 tableVars.Clear();
             }
+        }
+
+        static bool IsFlow(List<Tok> st) =>
+            st[0].Is("IF") || st[0].Is("BEGIN") && (st.Count == 1 || !st[1].IsAny("TRAN", "TRANSACTION", "DISTRIBUTED"));
+
+        /// <summary>Puts the END of a BEGIN ... END block and the ELSE of an IF, left at the end of a statement, into statements of their own.</summary>
+        static List<List<Tok>> Blocks(List<List<Tok>> statements)
+        {
+            var result = new List<List<Tok>>();
+            foreach (var s in statements)
+            {
+                var st = s;
+                var tail = new List<List<Tok>>();
+                while (st.Count > 1 && (st[st.Count - 1].Is("ELSE")
+                    || st[st.Count - 1].Is("END") && st.Count(x => x.Is("END")) > st.Count(x => x.IsAny("CASE", "BEGIN"))))
+                {
+                    tail.Insert(0, new List<Tok> { st[st.Count - 1] });
+                    st = st.Take(st.Count - 1).ToList();
+                }
+                result.Add(st);
+                result.AddRange(tail);
+            }
+            return result;
         }
 
         void Statement(List<Tok> st, TokenWriter w, int done, int more)

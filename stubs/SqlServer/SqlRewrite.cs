@@ -292,8 +292,42 @@ namespace SqlServerStandIn
         /// <summary>Rewrites one statement's tokens for SQLite and returns its text.</summary>
         public static string Translate(List<Tok> input, ISet<string> tableVariables = null)
         {
-            var t = Pass1(input, tableVariables);
+            var t = Pass1(Unpivot(input), tableVariables);
             return Join(Plus(t, 0, t.Count));
+        }
+
+        /// <summary>
+        /// src alias UNPIVOT (v FOR c IN ([a], [b], ...)) alias2 -> (SELECT 'a' AS c, alias.[a] AS v FROM src alias
+        /// WHERE alias.[a] IS NOT NULL UNION ALL ...) alias2. The result holds c and v only, not the other columns of src.
+        /// </summary>
+        static List<Tok> Unpivot(List<Tok> t)
+        {
+            int u = t.FindIndex(x => x.Is("UNPIVOT"));
+            if (u < 2 || u + 1 >= t.Count || t[u + 1].K != K.LP) return t;
+            int aliasAt = u - 1, srcEnd = t[u - 2].Is("AS") ? u - 3 : u - 2, srcStart = srcEnd;
+            if (t[srcEnd].K == K.RP)
+                for (int depth = 0, i = srcEnd; i >= 0; i--)
+                {
+                    if (t[i].K == K.RP) depth++;
+                    else if (t[i].K == K.LP && --depth == 0) { srcStart = i; break; }
+                }
+            int close = Match(t, u + 1);
+            var value = t[u + 2]; var name = t[u + 4];
+            int inLp = u + 6;
+            var parts = new List<Tok>();
+            foreach (var c in SplitCommas(t, inLp + 1, Match(t, inLp)))
+            {
+                if (parts.Count > 0) parts.AddRange(new[] { W("UNION"), W("ALL") });
+                var col = new List<Tok> { t[aliasAt], new Tok(K.Dot, "."), new Tok(K.Ident, c[0].T) };
+                parts.AddRange(new[] { W("SELECT"), new Tok(K.Str, c[0].T), W("AS"), name, Comma });
+                parts.AddRange(col); parts.Add(W("AS")); parts.Add(value); parts.Add(W("FROM"));
+                parts.AddRange(t.Skip(srcStart).Take(srcEnd - srcStart + 1)); parts.Add(t[aliasAt]);
+                parts.Add(W("WHERE")); parts.AddRange(col); parts.AddRange(new[] { W("IS"), W("NOT"), W("NULL") });
+            }
+            var o = t.Take(srcStart).ToList();
+            o.Add(LP); o.AddRange(parts); o.Add(RP);
+            o.AddRange(t.Skip(close + 1));
+            return Unpivot(o);
         }
 
         static List<Tok> Pass1(List<Tok> src, ISet<string> tableVariables)
@@ -518,6 +552,7 @@ namespace SqlServerStandIn
                     // SQLite type names take numbers only: (max) is kept as (-1).
                     if (i < d.Count && d[i].K == K.LP) { int m = Match(d, i); type += string.Concat(d.Skip(i).Take(m - i + 1).Select(x => x.Is("max") ? "-1" : x.T)); i = m + 1; }
                 }
+                List<Tok> keyAfter = null;
                 bool isIdentity = identity != null && d[0].T.Equals(identity, StringComparison.OrdinalIgnoreCase);
                 if (isIdentity) col.AddRange(Tokenize("INTEGER PRIMARY KEY AUTOINCREMENT"));
                 else if (type != "") col.Add(W(type));
@@ -528,6 +563,8 @@ namespace SqlServerStandIn
                     if (x.Is("COLLATE")) { i++; continue; }
                     if (x.Is("NOT") && i + 2 < d.Count && d[i + 1].Is("FOR") && d[i + 2].Is("REPLICATION")) { i += 2; continue; }
                     if (isIdentity && x.Is("PRIMARY") && i + 1 < d.Count && d[i + 1].Is("KEY")) { i++; continue; }
+                    // "c INT PRIMARY KEY(c)": a table constraint written after the column without its comma
+                    if (x.Is("PRIMARY") && i + 2 < d.Count && d[i + 1].Is("KEY") && d[i + 2].K == K.LP) { keyAfter = d.Skip(i).ToList(); break; }
                     if (x.Is("DEFAULT") && i + 2 < d.Count && d[i + 1].K == K.Word && d[i + 2].K == K.LP)
                     {
                         int m = Match(d, i + 2);
@@ -540,6 +577,7 @@ namespace SqlServerStandIn
                 if (IsCharType(type)) col.AddRange(Tokenize("COLLATE TSQL"));
                 if (d[0].T == rowversion) col.AddRange(Tokenize("DEFAULT (tsql_rowversion())"));
                 cols.Add(Translate(col));
+                if (keyAfter != null) cols.Add(Translate(StripIndexOptions(keyAfter)));
             }
             var sql = new List<string> { "CREATE " + (temp ? "TEMP " : "") + "TABLE " + table + " (" + string.Join(", ", cols) + ")" };
             if (rowversion != null)

@@ -52,7 +52,13 @@ Namespace Jalnorex.Ixvorio.Framework.UI
     ''' </summary>
     Public Class JalnorexTextEditor
         Inherits GrapeCity.Win.Input.Number
-        Implements IJalnorexErrorControl
+        Implements IJalnorexErrorControl, ISupportInitialize
+
+        ''' <summary>デザイナーの初期化の開始・終了(することはありません)</summary>
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
 
         ''' <summary>文字の折り返し(NoWrap 以外で折り返す)</summary>
         Public Property WrapMode As GrapeCity.Win.Input.WrapMode

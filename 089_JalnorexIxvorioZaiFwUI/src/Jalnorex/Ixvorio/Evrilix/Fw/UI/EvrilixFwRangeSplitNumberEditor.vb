@@ -113,10 +113,10 @@ Namespace Global.Jalnorex.Ixvorio.Evrilix.Fw.UI
                         If SelectionLength > 0 Then
                             '選択範囲に貼り付け
                             movedText = Me.Text.Remove(SelectionStart, SelectionLength)
-                            movedText = movedText.Insert(SelectionStart, My.Computer.Clipboard.GetText())
+                            movedText = movedText.Insert(SelectionStart, Clipboard.GetText())
                         Else
                             'インサーションポイントに貼り付け
-                            movedText = Me.Text.Insert(SelectionStart, My.Computer.Clipboard.GetText())
+                            movedText = Me.Text.Insert(SelectionStart, Clipboard.GetText())
                         End If
                         ' An invalid paste is dropped by not passing the message on, so the text
                         ' stays as it was.
