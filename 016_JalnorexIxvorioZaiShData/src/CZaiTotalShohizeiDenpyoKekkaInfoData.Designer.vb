@@ -289,12 +289,6 @@ Partial Public Class CZaiTotalShohizeiDenpyoKekkaInfoData
         
         Private columnKazeiKbn As Global.System.Data.DataColumn
         
-        Private columnRowFilter As Global.System.Data.DataColumn
-        
-        Private columnToTable As Global.System.Data.DataColumn
-        
-        Private columnDispose As Global.System.Data.DataColumn
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -395,30 +389,6 @@ Partial Public Class CZaiTotalShohizeiDenpyoKekkaInfoData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property RowFilterColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnRowFilter
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property ToTableColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnToTable
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property DisposeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDispose
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -455,9 +425,9 @@ Partial Public Class CZaiTotalShohizeiDenpyoKekkaInfoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiTotalShohizeiDenpyoKekkaInfoRow(ByVal ZeiritsuKbn As String, ByVal ZeikomiKingaku As Decimal, ByVal ZeinukiKingaku As Decimal, ByVal ZeigakuKingaku As Decimal, ByVal FurikaegozeinukiKingaku As Decimal, ByVal FurikaeshohizeiKingaku As Decimal, ByVal SonotaKingakku As Decimal, ByVal KazeiKbn As Integer, ByVal RowFilter As String, ByVal ToTable As String, ByVal Dispose As String) As C_ZaiTotalShohizeiDenpyoKekkaInfoRow
+        Public Overloads Function AddC_ZaiTotalShohizeiDenpyoKekkaInfoRow(ByVal ZeiritsuKbn As String, ByVal ZeikomiKingaku As Decimal, ByVal ZeinukiKingaku As Decimal, ByVal ZeigakuKingaku As Decimal, ByVal FurikaegozeinukiKingaku As Decimal, ByVal FurikaeshohizeiKingaku As Decimal, ByVal SonotaKingakku As Decimal, ByVal KazeiKbn As Integer) As C_ZaiTotalShohizeiDenpyoKekkaInfoRow
             Dim rowC_ZaiTotalShohizeiDenpyoKekkaInfoRow As C_ZaiTotalShohizeiDenpyoKekkaInfoRow = CType(Me.NewRow,C_ZaiTotalShohizeiDenpyoKekkaInfoRow)
-            Dim columnValuesArray() As Object = New Object() {ZeiritsuKbn, ZeikomiKingaku, ZeinukiKingaku, ZeigakuKingaku, FurikaegozeinukiKingaku, FurikaeshohizeiKingaku, SonotaKingakku, KazeiKbn, RowFilter, ToTable, Dispose}
+            Dim columnValuesArray() As Object = New Object() {ZeiritsuKbn, ZeikomiKingaku, ZeinukiKingaku, ZeigakuKingaku, FurikaegozeinukiKingaku, FurikaeshohizeiKingaku, SonotaKingakku, KazeiKbn}
             rowC_ZaiTotalShohizeiDenpyoKekkaInfoRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowC_ZaiTotalShohizeiDenpyoKekkaInfoRow)
             Return rowC_ZaiTotalShohizeiDenpyoKekkaInfoRow
@@ -465,8 +435,8 @@ Partial Public Class CZaiTotalShohizeiDenpyoKekkaInfoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByZeiritsuKbnKazeiKbn(ByVal ZeiritsuKbn As String, ByVal KazeiKbn As Integer) As C_ZaiTotalShohizeiDenpyoKekkaInfoRow
-            Return CType(Me.Rows.Find(New Object() {ZeiritsuKbn, KazeiKbn}),C_ZaiTotalShohizeiDenpyoKekkaInfoRow)
+        Public Function FindByKazeiKbnZeiritsuKbn(ByVal KazeiKbn As Integer, ByVal ZeiritsuKbn As String) As C_ZaiTotalShohizeiDenpyoKekkaInfoRow
+            Return CType(Me.Rows.Find(New Object() {KazeiKbn, ZeiritsuKbn}),C_ZaiTotalShohizeiDenpyoKekkaInfoRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -494,9 +464,6 @@ Partial Public Class CZaiTotalShohizeiDenpyoKekkaInfoData
             Me.columnFurikaeshohizeiKingaku = MyBase.Columns("FurikaeshohizeiKingaku")
             Me.columnSonotaKingakku = MyBase.Columns("SonotaKingakku")
             Me.columnKazeiKbn = MyBase.Columns("KazeiKbn")
-            Me.columnRowFilter = MyBase.Columns("RowFilter")
-            Me.columnToTable = MyBase.Columns("ToTable")
-            Me.columnDispose = MyBase.Columns("Dispose")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -518,15 +485,9 @@ Partial Public Class CZaiTotalShohizeiDenpyoKekkaInfoData
             MyBase.Columns.Add(Me.columnSonotaKingakku)
             Me.columnKazeiKbn = New Global.System.Data.DataColumn("KazeiKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKazeiKbn)
-            Me.columnRowFilter = New Global.System.Data.DataColumn("RowFilter", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnRowFilter)
-            Me.columnToTable = New Global.System.Data.DataColumn("ToTable", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnToTable)
-            Me.columnDispose = New Global.System.Data.DataColumn("Dispose", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDispose)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnZeiritsuKbn, Me.columnKazeiKbn}, true))
-            Me.columnZeiritsuKbn.AllowDBNull = false
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnKazeiKbn, Me.columnZeiritsuKbn}, true))
             Me.columnKazeiKbn.AllowDBNull = false
+            Me.columnZeiritsuKbn.AllowDBNull = false
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -853,78 +814,6 @@ Partial Public Class CZaiTotalShohizeiDenpyoKekkaInfoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NRowFilter() As Object
-            Get
-                Return Me(Me.tableC_ZaiTotalShohizeiDenpyoKekkaInfo.RowFilterColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTotalShohizeiDenpyoKekkaInfo.RowFilterColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property RowFilter() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTotalShohizeiDenpyoKekkaInfo.RowFilterColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTotalShohizeiDenpyoKekkaInfo' にある列 'RowFilter' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTotalShohizeiDenpyoKekkaInfo.RowFilterColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NToTable() As Object
-            Get
-                Return Me(Me.tableC_ZaiTotalShohizeiDenpyoKekkaInfo.ToTableColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTotalShohizeiDenpyoKekkaInfo.ToTableColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property ToTable() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTotalShohizeiDenpyoKekkaInfo.ToTableColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTotalShohizeiDenpyoKekkaInfo' にある列 'ToTable' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTotalShohizeiDenpyoKekkaInfo.ToTableColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NDispose() As Object
-            Get
-                Return Me(Me.tableC_ZaiTotalShohizeiDenpyoKekkaInfo.DisposeColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTotalShohizeiDenpyoKekkaInfo.DisposeColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property Dispose() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTotalShohizeiDenpyoKekkaInfo.DisposeColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTotalShohizeiDenpyoKekkaInfo' にある列 'Dispose' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTotalShohizeiDenpyoKekkaInfo.DisposeColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsZeikomiKingakuNull() As Boolean
             Return Me.IsNull(Me.tableC_ZaiTotalShohizeiDenpyoKekkaInfo.ZeikomiKingakuColumn.ColumnName)
         End Function
@@ -993,42 +882,6 @@ Partial Public Class CZaiTotalShohizeiDenpyoKekkaInfoData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetSonotaKingakkuNull()
             Me(Me.tableC_ZaiTotalShohizeiDenpyoKekkaInfo.SonotaKingakkuColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsRowFilterNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTotalShohizeiDenpyoKekkaInfo.RowFilterColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetRowFilterNull()
-            Me(Me.tableC_ZaiTotalShohizeiDenpyoKekkaInfo.RowFilterColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsToTableNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTotalShohizeiDenpyoKekkaInfo.ToTableColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetToTableNull()
-            Me(Me.tableC_ZaiTotalShohizeiDenpyoKekkaInfo.ToTableColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDisposeNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTotalShohizeiDenpyoKekkaInfo.DisposeColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDisposeNull()
-            Me(Me.tableC_ZaiTotalShohizeiDenpyoKekkaInfo.DisposeColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

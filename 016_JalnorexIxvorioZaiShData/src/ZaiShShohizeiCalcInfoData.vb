@@ -583,4 +583,14 @@ Public Class ZaiShShohizeiCalcInfoData
             Me.m_Shz6ShuShinkokushoKanniDs = value
         End Set
     End Property
+    ''' <summary>
+    ''' 各データセットが持つテーブルの名前
+    ''' </summary>
+    Public Class TableName
+        Public Const T_ShzFhyo2Ippan As String = "T_ShzFhyo2Ippan"
+        Public Const T_ShzShinkokushoIppan As String = "T_ShzShinkokushoIppan"
+        Public Const T_ShzShinkokushoKani As String = "T_ShzShinkokushoKani"
+        Private Sub New()
+        End Sub
+    End Class
 End Class

@@ -6,6 +6,10 @@ Option Strict On
 ''' enums hold integer codes.
 ''' </summary>
 Public Class ZaiShConst
+    ''' <summary>
+    ''' 課税区分：簡易課税 (KomonsakiKazeiKubun.KaniKazei と同じコード)
+    ''' </summary>
+    Public Const KazeiKbnKaniKazei As String = "1"
 
     ''' <summary>
     ''' 消費税申告書様式区分

@@ -134,7 +134,7 @@ Public Class ZaiSpCreateKamokuGenponResultDac
         ret.ZaiGokeiKamoku = zaiGokeiKamokuDac.SelectInfo(userContext.JimushoID, komonsakiNaibuID, Nothing, Nothing, 0)
 
         Dim zaiChohyoOrderDac As New ZaiChohyoOrderDac
-        ret.ZaiChohyoOrder = zaiChohyoOrderDac.SelectInfo(userContext.JimushoID, komonsakiNaibuID, Nothing, Nothing, 0)
+        ret.ZaiChohyoOrder = zaiChohyoOrderDac.SelectInfo(userContext.JimushoID, komonsakiNaibuID, con:=Nothing, trans:=Nothing, DataVersion:=0)
 
         Dim zaiChohyoInyoKamokuDac As New ZaiChohyoInyoKamokuDac
         ret.ZaiChohyoInyoKamoku = zaiChohyoInyoKamokuDac.SelectInfo(userContext.JimushoID, komonsakiNaibuID, Nothing, Nothing, 0)

@@ -273,6 +273,14 @@ Partial Public Class ZaiChohyoMishiyoKamokuCheckInfoData
     Partial Public Class M_ZaiChohyoMishiyoKamokuCheckInfoDataTable
         Inherits Global.System.Data.TypedTableBase(Of M_ZaiChohyoMishiyoKamokuCheckInfoRow)
         
+        Private columnJimushoID As Global.System.Data.DataColumn
+        
+        Private columnKamokuTaikeiID As Global.System.Data.DataColumn
+        
+        Private columnChohyoNumber As Global.System.Data.DataColumn
+        
+        Private columnYosoKbn As Global.System.Data.DataColumn
+        
         Private columnRowVersion As Global.System.Data.DataColumn
         
         Private columnLastUpdateUserID As Global.System.Data.DataColumn
@@ -313,6 +321,38 @@ Partial Public Class ZaiChohyoMishiyoKamokuCheckInfoData
             MyBase.New(info, context)
             Me.InitVars
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property JimushoIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnJimushoID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KamokuTaikeiIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKamokuTaikeiID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ChohyoNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnChohyoNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property YosoKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnYosoKbn
+            End Get
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -375,9 +415,9 @@ Partial Public Class ZaiChohyoMishiyoKamokuCheckInfoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiChohyoMishiyoKamokuCheckInfoRow(ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiChohyoMishiyoKamokuCheckInfoRow
+        Public Overloads Function AddM_ZaiChohyoMishiyoKamokuCheckInfoRow(ByVal JimushoID As String, ByVal KamokuTaikeiID As Integer, ByVal ChohyoNumber As Integer, ByVal YosoKbn As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiChohyoMishiyoKamokuCheckInfoRow
             Dim rowM_ZaiChohyoMishiyoKamokuCheckInfoRow As M_ZaiChohyoMishiyoKamokuCheckInfoRow = CType(Me.NewRow,M_ZaiChohyoMishiyoKamokuCheckInfoRow)
-            Dim columnValuesArray() As Object = New Object() {RowVersion, LastUpdateUserID, LastUpdateTime}
+            Dim columnValuesArray() As Object = New Object() {JimushoID, KamokuTaikeiID, ChohyoNumber, YosoKbn, RowVersion, LastUpdateUserID, LastUpdateTime}
             rowM_ZaiChohyoMishiyoKamokuCheckInfoRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowM_ZaiChohyoMishiyoKamokuCheckInfoRow)
             Return rowM_ZaiChohyoMishiyoKamokuCheckInfoRow
@@ -400,6 +440,10 @@ Partial Public Class ZaiChohyoMishiyoKamokuCheckInfoData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
+            Me.columnJimushoID = MyBase.Columns("JimushoID")
+            Me.columnKamokuTaikeiID = MyBase.Columns("KamokuTaikeiID")
+            Me.columnChohyoNumber = MyBase.Columns("ChohyoNumber")
+            Me.columnYosoKbn = MyBase.Columns("YosoKbn")
             Me.columnRowVersion = MyBase.Columns("RowVersion")
             Me.columnLastUpdateUserID = MyBase.Columns("LastUpdateUserID")
             Me.columnLastUpdateTime = MyBase.Columns("LastUpdateTime")
@@ -408,6 +452,14 @@ Partial Public Class ZaiChohyoMishiyoKamokuCheckInfoData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
+            Me.columnJimushoID = New Global.System.Data.DataColumn("JimushoID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnJimushoID)
+            Me.columnKamokuTaikeiID = New Global.System.Data.DataColumn("KamokuTaikeiID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKamokuTaikeiID)
+            Me.columnChohyoNumber = New Global.System.Data.DataColumn("ChohyoNumber", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChohyoNumber)
+            Me.columnYosoKbn = New Global.System.Data.DataColumn("YosoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnYosoKbn)
             Me.columnRowVersion = New Global.System.Data.DataColumn("RowVersion", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRowVersion)
             Me.columnLastUpdateUserID = New Global.System.Data.DataColumn("LastUpdateUserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -556,6 +608,102 @@ Partial Public Class ZaiChohyoMishiyoKamokuCheckInfoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NJimushoID() As Object
+            Get
+                Return Me(Me.tableM_ZaiChohyoMishiyoKamokuCheckInfo.JimushoIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoMishiyoKamokuCheckInfo.JimushoIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property JimushoID() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiChohyoMishiyoKamokuCheckInfo.JimushoIDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiChohyoMishiyoKamokuCheckInfo' にある列 'JimushoID' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoMishiyoKamokuCheckInfo.JimushoIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKamokuTaikeiID() As Object
+            Get
+                Return Me(Me.tableM_ZaiChohyoMishiyoKamokuCheckInfo.KamokuTaikeiIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoMishiyoKamokuCheckInfo.KamokuTaikeiIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KamokuTaikeiID() As Integer
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiChohyoMishiyoKamokuCheckInfo.KamokuTaikeiIDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiChohyoMishiyoKamokuCheckInfo' にある列 'KamokuTaikeiID' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoMishiyoKamokuCheckInfo.KamokuTaikeiIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NChohyoNumber() As Object
+            Get
+                Return Me(Me.tableM_ZaiChohyoMishiyoKamokuCheckInfo.ChohyoNumberColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoMishiyoKamokuCheckInfo.ChohyoNumberColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property ChohyoNumber() As Integer
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiChohyoMishiyoKamokuCheckInfo.ChohyoNumberColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiChohyoMishiyoKamokuCheckInfo' にある列 'ChohyoNumber' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoMishiyoKamokuCheckInfo.ChohyoNumberColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NYosoKbn() As Object
+            Get
+                Return Me(Me.tableM_ZaiChohyoMishiyoKamokuCheckInfo.YosoKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoMishiyoKamokuCheckInfo.YosoKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property YosoKbn() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiChohyoMishiyoKamokuCheckInfo.YosoKbnColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiChohyoMishiyoKamokuCheckInfo' にある列 'YosoKbn' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoMishiyoKamokuCheckInfo.YosoKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NRowVersion() As Object
             Get
                 Return Me(Me.tableM_ZaiChohyoMishiyoKamokuCheckInfo.RowVersionColumn.ColumnName)
@@ -625,6 +773,54 @@ Partial Public Class ZaiChohyoMishiyoKamokuCheckInfoData
                 Me(Me.tableM_ZaiChohyoMishiyoKamokuCheckInfo.LastUpdateTimeColumn.ColumnName) = value
             End Set
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsJimushoIDNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiChohyoMishiyoKamokuCheckInfo.JimushoIDColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetJimushoIDNull()
+            Me(Me.tableM_ZaiChohyoMishiyoKamokuCheckInfo.JimushoIDColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKamokuTaikeiIDNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiChohyoMishiyoKamokuCheckInfo.KamokuTaikeiIDColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKamokuTaikeiIDNull()
+            Me(Me.tableM_ZaiChohyoMishiyoKamokuCheckInfo.KamokuTaikeiIDColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsChohyoNumberNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiChohyoMishiyoKamokuCheckInfo.ChohyoNumberColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetChohyoNumberNull()
+            Me(Me.tableM_ZaiChohyoMishiyoKamokuCheckInfo.ChohyoNumberColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsYosoKbnNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiChohyoMishiyoKamokuCheckInfo.YosoKbnColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetYosoKbnNull()
+            Me(Me.tableM_ZaiChohyoMishiyoKamokuCheckInfo.YosoKbnColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

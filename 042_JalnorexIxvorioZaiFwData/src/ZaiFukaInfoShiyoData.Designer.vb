@@ -655,8 +655,8 @@ Partial Public Class ZaiFukaInfoShiyoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByJimushoIDNaibuIDChohyoIDChohyoKbn(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal ChohyoID As String, ByVal ChohyoKbn As Integer) As M_ZaiFukaInfoShiyoRow
-            Return CType(Me.Rows.Find(New Object() {JimushoID, NaibuID, ChohyoID, ChohyoKbn}),M_ZaiFukaInfoShiyoRow)
+        Public Function FindByJimushoIDNaibuIDChohyoKbnChohyoID(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal ChohyoKbn As Integer, ByVal ChohyoID As String) As M_ZaiFukaInfoShiyoRow
+            Return CType(Me.Rows.Find(New Object() {JimushoID, NaibuID, ChohyoKbn, ChohyoID}),M_ZaiFukaInfoShiyoRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -771,11 +771,11 @@ Partial Public Class ZaiFukaInfoShiyoData
             MyBase.Columns.Add(Me.columnLastUpdateUserID)
             Me.columnLastUpdateTime = New Global.System.Data.DataColumn("LastUpdateTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLastUpdateTime)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnJimushoID, Me.columnNaibuID, Me.columnChohyoID, Me.columnChohyoKbn}, true))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnJimushoID, Me.columnNaibuID, Me.columnChohyoKbn, Me.columnChohyoID}, true))
             Me.columnJimushoID.AllowDBNull = false
             Me.columnNaibuID.AllowDBNull = false
-            Me.columnChohyoID.AllowDBNull = false
             Me.columnChohyoKbn.AllowDBNull = false
+            Me.columnChohyoID.AllowDBNull = false
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

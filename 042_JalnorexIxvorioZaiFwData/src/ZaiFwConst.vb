@@ -850,6 +850,8 @@ Public Class ZaiFwConst
         NewKi = 0
         TOUKI = 1
         TsukiTsu = 1
+        KEIJO = 1
+        Mishime = 1
         Mikai = 2
         Kbn_None = 10
         [Flag] = 11
@@ -860,7 +862,7 @@ Public Class ZaiFwConst
     End Enum
 
     ''' <summary>
-    ''' Numbered 0 to 16 without gaps; append new members at the end so existing numbers stay
+    ''' Numbered from 0 without gaps; append new members at the end so existing numbers stay
     ''' unchanged.
     ''' </summary>
     Public Enum UpdateMaster As Integer
@@ -883,6 +885,46 @@ Public Class ZaiFwConst
         M_ZaiBunsanControl = 16
         確定 = 14
         仕訳 = 15
+        ShiwakeI = 17
+        Kamoku = 18
+        Hojo = 19
+        Jisho = 20
+        Master = 21
+        ZaiBasicInfo = 22
+        ZaiFwKazeiKbn = 23
+        ZAI_UPDMST_MS = 24
+        TekiyoAll = 25
+        TorihikisakiInfo = 26
+        ZaiShiwakeTa = 27
+        Shiharai_Nyukin = 28
+        ShiwakeJishoZeiritsuChikan = 29
+        ShiwakeStatus = 30
+        SpShiwakeTable = 31
+        M_Kigyo_Zaimu = 32
+        M_Zaimu_Kanjo_Kamoku = 33
+        M_Zaimu_Hojo_Kamoku = 34
+        M_Zaimu_Bumon_Kanri = 35
+        M_Zaimu_Teki_Renso = 36
+        M_Zaimu_Teki_Key = 37
+        M_Zaimu_Teki_Code = 38
+        M_Zaimu_Teki_Renso_Key = 39
+        M_Zaimu_Teki_Renso_Code = 40
+        M_Zaimu_Teki_Key_Code = 41
+        M_Zaimu_Teki_Renso_Key_Code = 42
+        M_Zaimu_Tannitsu_Jisho = 43
+        M_Zaimu_Shohizei = 44
+        T_Zaimu_Kessanki = 45
+        Zandaka = 46
+        UpdateMasterHCurrent = 47
+        ZAI_SW_TEKIYO_RENSO = 48
+        ZAI_SW_TEKIYO_KEY = 49
+        ZAI_SW_TEKIYO_CODE = 50
+        MultiUser = 51
+        KianDateHaneiInsert = 52
+        ShiwakeSakujo = 53
+        Project_Master = 54
+        KyotsuhiBumon = 55
+        BM = 56
     End Enum
 
 End Class

@@ -735,8 +735,8 @@ Partial Public Class ZaiKbnNameInfoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByJimushoIDKbnNameItemIDKbnNameID(ByVal JimushoID As String, ByVal KbnNameItemID As String, ByVal KbnNameID As String) As M_ZaiKbnNameInfoRow
-            Return CType(Me.Rows.Find(New Object() {JimushoID, KbnNameItemID, KbnNameID}),M_ZaiKbnNameInfoRow)
+        Public Function FindByJimushoIDKbnNameIDKbnNameItemID(ByVal JimushoID As String, ByVal KbnNameID As String, ByVal KbnNameItemID As String) As M_ZaiKbnNameInfoRow
+            Return CType(Me.Rows.Find(New Object() {JimushoID, KbnNameID, KbnNameItemID}),M_ZaiKbnNameInfoRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -875,10 +875,10 @@ Partial Public Class ZaiKbnNameInfoData
             MyBase.Columns.Add(Me.columnLastUpdateUserID)
             Me.columnLastUpdateTime = New Global.System.Data.DataColumn("LastUpdateTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLastUpdateTime)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnJimushoID, Me.columnKbnNameItemID, Me.columnKbnNameID}, true))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnJimushoID, Me.columnKbnNameID, Me.columnKbnNameItemID}, true))
             Me.columnJimushoID.AllowDBNull = false
-            Me.columnKbnNameItemID.AllowDBNull = false
             Me.columnKbnNameID.AllowDBNull = false
+            Me.columnKbnNameItemID.AllowDBNull = false
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -95,6 +95,8 @@ Public Class ZaiCfConst
         zenki = 2
         ''' <summary>前々期</summary>
         zenzenki = 3
+        ''' <summary>通常期 (M_ZaiCFZaimuZandaka の期区分：通常期 1、決算整理期 2)</summary>
+        futsuKi = 1
     End Enum
 #End Region
 

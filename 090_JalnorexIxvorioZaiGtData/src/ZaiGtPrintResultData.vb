@@ -20,13 +20,13 @@ Public Class ZaiGtSuitochoResultData
 		''' Numbering starts at 1 to match the documented codes 1 to 4. The default 0 of an unset
 		''' field matches no member.
 		''' </summary>
-		GenkinSuitocho = 1
+		Genkin = 1
 		''' <summary>
 		''' Later members count on from 1 (2, 3, 4), so reordering them changes the stored codes.
 		''' </summary>
-		YokinSuitocho
-		Urikakecho
-		Kaikakecho
+		Yokin
+		Urikake
+		Kaikake
 	End Enum
 #End Region
 #Region "プロパティー"

@@ -275,7 +275,13 @@ Partial Public Class CZaiKbMap3GokiData
         
         Private columnKamokuCodeChar As Global.System.Data.DataColumn
         
+        Private columnKamokuHyojiName As Global.System.Data.DataColumn
+        
         Private columnZandaka4Kimae As Global.System.Data.DataColumn
+        
+        Private columnZandaka3Kimae As Global.System.Data.DataColumn
+        
+        Private columnZandaka2Kimae As Global.System.Data.DataColumn
         
         Private columnZandaka1Kimae As Global.System.Data.DataColumn
         
@@ -324,9 +330,33 @@ Partial Public Class CZaiKbMap3GokiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KamokuHyojiNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKamokuHyojiName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property Zandaka4KimaeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnZandaka4Kimae
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Zandaka3KimaeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZandaka3Kimae
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Zandaka2KimaeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZandaka2Kimae
             End Get
         End Property
         
@@ -375,9 +405,9 @@ Partial Public Class CZaiKbMap3GokiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiKbMap3GokiRow(ByVal KamokuCodeChar As String, ByVal Zandaka4Kimae As String, ByVal Zandaka1Kimae As String) As C_ZaiKbMap3GokiRow
+        Public Overloads Function AddC_ZaiKbMap3GokiRow(ByVal KamokuCodeChar As String, ByVal KamokuHyojiName As String, ByVal Zandaka4Kimae As Decimal, ByVal Zandaka3Kimae As Decimal, ByVal Zandaka2Kimae As Decimal, ByVal Zandaka1Kimae As Decimal) As C_ZaiKbMap3GokiRow
             Dim rowC_ZaiKbMap3GokiRow As C_ZaiKbMap3GokiRow = CType(Me.NewRow,C_ZaiKbMap3GokiRow)
-            Dim columnValuesArray() As Object = New Object() {KamokuCodeChar, Zandaka4Kimae, Zandaka1Kimae}
+            Dim columnValuesArray() As Object = New Object() {KamokuCodeChar, KamokuHyojiName, Zandaka4Kimae, Zandaka3Kimae, Zandaka2Kimae, Zandaka1Kimae}
             rowC_ZaiKbMap3GokiRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowC_ZaiKbMap3GokiRow)
             Return rowC_ZaiKbMap3GokiRow
@@ -401,7 +431,10 @@ Partial Public Class CZaiKbMap3GokiData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
             Me.columnKamokuCodeChar = MyBase.Columns("KamokuCodeChar")
+            Me.columnKamokuHyojiName = MyBase.Columns("KamokuHyojiName")
             Me.columnZandaka4Kimae = MyBase.Columns("Zandaka4Kimae")
+            Me.columnZandaka3Kimae = MyBase.Columns("Zandaka3Kimae")
+            Me.columnZandaka2Kimae = MyBase.Columns("Zandaka2Kimae")
             Me.columnZandaka1Kimae = MyBase.Columns("Zandaka1Kimae")
         End Sub
         
@@ -410,9 +443,15 @@ Partial Public Class CZaiKbMap3GokiData
         Private Sub InitClass()
             Me.columnKamokuCodeChar = New Global.System.Data.DataColumn("KamokuCodeChar", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamokuCodeChar)
-            Me.columnZandaka4Kimae = New Global.System.Data.DataColumn("Zandaka4Kimae", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKamokuHyojiName = New Global.System.Data.DataColumn("KamokuHyojiName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKamokuHyojiName)
+            Me.columnZandaka4Kimae = New Global.System.Data.DataColumn("Zandaka4Kimae", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZandaka4Kimae)
-            Me.columnZandaka1Kimae = New Global.System.Data.DataColumn("Zandaka1Kimae", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnZandaka3Kimae = New Global.System.Data.DataColumn("Zandaka3Kimae", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZandaka3Kimae)
+            Me.columnZandaka2Kimae = New Global.System.Data.DataColumn("Zandaka2Kimae", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZandaka2Kimae)
+            Me.columnZandaka1Kimae = New Global.System.Data.DataColumn("Zandaka1Kimae", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZandaka1Kimae)
         End Sub
         
@@ -580,6 +619,30 @@ Partial Public Class CZaiKbMap3GokiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKamokuHyojiName() As Object
+            Get
+                Return Me(Me.tableC_ZaiKbMap3Goki.KamokuHyojiNameColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Goki.KamokuHyojiNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KamokuHyojiName() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKbMap3Goki.KamokuHyojiNameColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKbMap3Goki' にある列 'KamokuHyojiName' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Goki.KamokuHyojiNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NZandaka4Kimae() As Object
             Get
                 Return Me(Me.tableC_ZaiKbMap3Goki.Zandaka4KimaeColumn.ColumnName)
@@ -589,16 +652,64 @@ Partial Public Class CZaiKbMap3GokiData
             End Set
         End Property
         
-        Public Property Zandaka4Kimae() As String
+        Public Property Zandaka4Kimae() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKbMap3Goki.Zandaka4KimaeColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKbMap3Goki.Zandaka4KimaeColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKbMap3Goki' にある列 'Zandaka4Kimae' の値は DBNull です。", e)
                 End Try
             End Get
             Set
                 Me(Me.tableC_ZaiKbMap3Goki.Zandaka4KimaeColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZandaka3Kimae() As Object
+            Get
+                Return Me(Me.tableC_ZaiKbMap3Goki.Zandaka3KimaeColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Goki.Zandaka3KimaeColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Zandaka3Kimae() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKbMap3Goki.Zandaka3KimaeColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKbMap3Goki' にある列 'Zandaka3Kimae' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Goki.Zandaka3KimaeColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZandaka2Kimae() As Object
+            Get
+                Return Me(Me.tableC_ZaiKbMap3Goki.Zandaka2KimaeColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Goki.Zandaka2KimaeColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Zandaka2Kimae() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKbMap3Goki.Zandaka2KimaeColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKbMap3Goki' にある列 'Zandaka2Kimae' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Goki.Zandaka2KimaeColumn.ColumnName) = value
             End Set
         End Property
         
@@ -613,10 +724,10 @@ Partial Public Class CZaiKbMap3GokiData
             End Set
         End Property
         
-        Public Property Zandaka1Kimae() As String
+        Public Property Zandaka1Kimae() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKbMap3Goki.Zandaka1KimaeColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKbMap3Goki.Zandaka1KimaeColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKbMap3Goki' にある列 'Zandaka1Kimae' の値は DBNull です。", e)
                 End Try
@@ -640,6 +751,18 @@ Partial Public Class CZaiKbMap3GokiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKamokuHyojiNameNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKbMap3Goki.KamokuHyojiNameColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKamokuHyojiNameNull()
+            Me(Me.tableC_ZaiKbMap3Goki.KamokuHyojiNameColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsZandaka4KimaeNull() As Boolean
             Return Me.IsNull(Me.tableC_ZaiKbMap3Goki.Zandaka4KimaeColumn.ColumnName)
         End Function
@@ -648,6 +771,30 @@ Partial Public Class CZaiKbMap3GokiData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetZandaka4KimaeNull()
             Me(Me.tableC_ZaiKbMap3Goki.Zandaka4KimaeColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZandaka3KimaeNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKbMap3Goki.Zandaka3KimaeColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZandaka3KimaeNull()
+            Me(Me.tableC_ZaiKbMap3Goki.Zandaka3KimaeColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZandaka2KimaeNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKbMap3Goki.Zandaka2KimaeColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZandaka2KimaeNull()
+            Me(Me.tableC_ZaiKbMap3Goki.Zandaka2KimaeColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -275,9 +275,37 @@ Partial Public Class CZaiKbMap3TokiData
         
         Private columnBumonCode As Global.System.Data.DataColumn
         
+        Private columnBumonName As Global.System.Data.DataColumn
+        
         Private columnKamokuCodeChar As Global.System.Data.DataColumn
         
+        Private columnKamokuHyojiName As Global.System.Data.DataColumn
+        
         Private columnKishuZandaka As Global.System.Data.DataColumn
+        
+        Private columnZandaka1 As Global.System.Data.DataColumn
+        
+        Private columnZandaka2 As Global.System.Data.DataColumn
+        
+        Private columnZandaka3 As Global.System.Data.DataColumn
+        
+        Private columnZandaka4 As Global.System.Data.DataColumn
+        
+        Private columnZandaka5 As Global.System.Data.DataColumn
+        
+        Private columnZandaka6 As Global.System.Data.DataColumn
+        
+        Private columnZandaka7 As Global.System.Data.DataColumn
+        
+        Private columnZandaka8 As Global.System.Data.DataColumn
+        
+        Private columnZandaka9 As Global.System.Data.DataColumn
+        
+        Private columnZandaka10 As Global.System.Data.DataColumn
+        
+        Private columnZandaka11 As Global.System.Data.DataColumn
+        
+        Private columnZandaka12 As Global.System.Data.DataColumn
         
         Private columnZandaka13 As Global.System.Data.DataColumn
         
@@ -326,6 +354,14 @@ Partial Public Class CZaiKbMap3TokiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property BumonNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBumonName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property KamokuCodeCharColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnKamokuCodeChar
@@ -334,9 +370,113 @@ Partial Public Class CZaiKbMap3TokiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KamokuHyojiNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKamokuHyojiName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property KishuZandakaColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnKishuZandaka
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Zandaka1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZandaka1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Zandaka2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZandaka2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Zandaka3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZandaka3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Zandaka4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZandaka4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Zandaka5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZandaka5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Zandaka6Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZandaka6
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Zandaka7Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZandaka7
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Zandaka8Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZandaka8
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Zandaka9Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZandaka9
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Zandaka10Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZandaka10
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Zandaka11Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZandaka11
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Zandaka12Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZandaka12
             End Get
         End Property
         
@@ -385,9 +525,9 @@ Partial Public Class CZaiKbMap3TokiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiKbMap3TokiRow(ByVal BumonCode As String, ByVal KamokuCodeChar As String, ByVal KishuZandaka As Decimal, ByVal Zandaka13 As Decimal) As C_ZaiKbMap3TokiRow
+        Public Overloads Function AddC_ZaiKbMap3TokiRow(ByVal BumonCode As String, ByVal BumonName As String, ByVal KamokuCodeChar As String, ByVal KamokuHyojiName As String, ByVal KishuZandaka As Decimal, ByVal Zandaka1 As Decimal, ByVal Zandaka2 As Decimal, ByVal Zandaka3 As Decimal, ByVal Zandaka4 As Decimal, ByVal Zandaka5 As Decimal, ByVal Zandaka6 As Decimal, ByVal Zandaka7 As Decimal, ByVal Zandaka8 As Decimal, ByVal Zandaka9 As Decimal, ByVal Zandaka10 As Decimal, ByVal Zandaka11 As Decimal, ByVal Zandaka12 As Decimal, ByVal Zandaka13 As Decimal) As C_ZaiKbMap3TokiRow
             Dim rowC_ZaiKbMap3TokiRow As C_ZaiKbMap3TokiRow = CType(Me.NewRow,C_ZaiKbMap3TokiRow)
-            Dim columnValuesArray() As Object = New Object() {BumonCode, KamokuCodeChar, KishuZandaka, Zandaka13}
+            Dim columnValuesArray() As Object = New Object() {BumonCode, BumonName, KamokuCodeChar, KamokuHyojiName, KishuZandaka, Zandaka1, Zandaka2, Zandaka3, Zandaka4, Zandaka5, Zandaka6, Zandaka7, Zandaka8, Zandaka9, Zandaka10, Zandaka11, Zandaka12, Zandaka13}
             rowC_ZaiKbMap3TokiRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowC_ZaiKbMap3TokiRow)
             Return rowC_ZaiKbMap3TokiRow
@@ -411,8 +551,22 @@ Partial Public Class CZaiKbMap3TokiData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
             Me.columnBumonCode = MyBase.Columns("BumonCode")
+            Me.columnBumonName = MyBase.Columns("BumonName")
             Me.columnKamokuCodeChar = MyBase.Columns("KamokuCodeChar")
+            Me.columnKamokuHyojiName = MyBase.Columns("KamokuHyojiName")
             Me.columnKishuZandaka = MyBase.Columns("KishuZandaka")
+            Me.columnZandaka1 = MyBase.Columns("Zandaka1")
+            Me.columnZandaka2 = MyBase.Columns("Zandaka2")
+            Me.columnZandaka3 = MyBase.Columns("Zandaka3")
+            Me.columnZandaka4 = MyBase.Columns("Zandaka4")
+            Me.columnZandaka5 = MyBase.Columns("Zandaka5")
+            Me.columnZandaka6 = MyBase.Columns("Zandaka6")
+            Me.columnZandaka7 = MyBase.Columns("Zandaka7")
+            Me.columnZandaka8 = MyBase.Columns("Zandaka8")
+            Me.columnZandaka9 = MyBase.Columns("Zandaka9")
+            Me.columnZandaka10 = MyBase.Columns("Zandaka10")
+            Me.columnZandaka11 = MyBase.Columns("Zandaka11")
+            Me.columnZandaka12 = MyBase.Columns("Zandaka12")
             Me.columnZandaka13 = MyBase.Columns("Zandaka13")
         End Sub
         
@@ -421,10 +575,38 @@ Partial Public Class CZaiKbMap3TokiData
         Private Sub InitClass()
             Me.columnBumonCode = New Global.System.Data.DataColumn("BumonCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBumonCode)
+            Me.columnBumonName = New Global.System.Data.DataColumn("BumonName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBumonName)
             Me.columnKamokuCodeChar = New Global.System.Data.DataColumn("KamokuCodeChar", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamokuCodeChar)
+            Me.columnKamokuHyojiName = New Global.System.Data.DataColumn("KamokuHyojiName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKamokuHyojiName)
             Me.columnKishuZandaka = New Global.System.Data.DataColumn("KishuZandaka", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKishuZandaka)
+            Me.columnZandaka1 = New Global.System.Data.DataColumn("Zandaka1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZandaka1)
+            Me.columnZandaka2 = New Global.System.Data.DataColumn("Zandaka2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZandaka2)
+            Me.columnZandaka3 = New Global.System.Data.DataColumn("Zandaka3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZandaka3)
+            Me.columnZandaka4 = New Global.System.Data.DataColumn("Zandaka4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZandaka4)
+            Me.columnZandaka5 = New Global.System.Data.DataColumn("Zandaka5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZandaka5)
+            Me.columnZandaka6 = New Global.System.Data.DataColumn("Zandaka6", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZandaka6)
+            Me.columnZandaka7 = New Global.System.Data.DataColumn("Zandaka7", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZandaka7)
+            Me.columnZandaka8 = New Global.System.Data.DataColumn("Zandaka8", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZandaka8)
+            Me.columnZandaka9 = New Global.System.Data.DataColumn("Zandaka9", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZandaka9)
+            Me.columnZandaka10 = New Global.System.Data.DataColumn("Zandaka10", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZandaka10)
+            Me.columnZandaka11 = New Global.System.Data.DataColumn("Zandaka11", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZandaka11)
+            Me.columnZandaka12 = New Global.System.Data.DataColumn("Zandaka12", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZandaka12)
             Me.columnZandaka13 = New Global.System.Data.DataColumn("Zandaka13", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZandaka13)
         End Sub
@@ -593,6 +775,30 @@ Partial Public Class CZaiKbMap3TokiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NBumonName() As Object
+            Get
+                Return Me(Me.tableC_ZaiKbMap3Toki.BumonNameColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.BumonNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property BumonName() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKbMap3Toki.BumonNameColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKbMap3Toki' にある列 'BumonName' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.BumonNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NKamokuCodeChar() As Object
             Get
                 Return Me(Me.tableC_ZaiKbMap3Toki.KamokuCodeCharColumn.ColumnName)
@@ -617,6 +823,30 @@ Partial Public Class CZaiKbMap3TokiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKamokuHyojiName() As Object
+            Get
+                Return Me(Me.tableC_ZaiKbMap3Toki.KamokuHyojiNameColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.KamokuHyojiNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KamokuHyojiName() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKbMap3Toki.KamokuHyojiNameColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKbMap3Toki' にある列 'KamokuHyojiName' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.KamokuHyojiNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NKishuZandaka() As Object
             Get
                 Return Me(Me.tableC_ZaiKbMap3Toki.KishuZandakaColumn.ColumnName)
@@ -636,6 +866,294 @@ Partial Public Class CZaiKbMap3TokiData
             End Get
             Set
                 Me(Me.tableC_ZaiKbMap3Toki.KishuZandakaColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZandaka1() As Object
+            Get
+                Return Me(Me.tableC_ZaiKbMap3Toki.Zandaka1Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.Zandaka1Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Zandaka1() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKbMap3Toki.Zandaka1Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKbMap3Toki' にある列 'Zandaka1' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.Zandaka1Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZandaka2() As Object
+            Get
+                Return Me(Me.tableC_ZaiKbMap3Toki.Zandaka2Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.Zandaka2Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Zandaka2() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKbMap3Toki.Zandaka2Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKbMap3Toki' にある列 'Zandaka2' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.Zandaka2Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZandaka3() As Object
+            Get
+                Return Me(Me.tableC_ZaiKbMap3Toki.Zandaka3Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.Zandaka3Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Zandaka3() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKbMap3Toki.Zandaka3Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKbMap3Toki' にある列 'Zandaka3' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.Zandaka3Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZandaka4() As Object
+            Get
+                Return Me(Me.tableC_ZaiKbMap3Toki.Zandaka4Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.Zandaka4Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Zandaka4() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKbMap3Toki.Zandaka4Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKbMap3Toki' にある列 'Zandaka4' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.Zandaka4Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZandaka5() As Object
+            Get
+                Return Me(Me.tableC_ZaiKbMap3Toki.Zandaka5Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.Zandaka5Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Zandaka5() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKbMap3Toki.Zandaka5Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKbMap3Toki' にある列 'Zandaka5' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.Zandaka5Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZandaka6() As Object
+            Get
+                Return Me(Me.tableC_ZaiKbMap3Toki.Zandaka6Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.Zandaka6Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Zandaka6() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKbMap3Toki.Zandaka6Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKbMap3Toki' にある列 'Zandaka6' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.Zandaka6Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZandaka7() As Object
+            Get
+                Return Me(Me.tableC_ZaiKbMap3Toki.Zandaka7Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.Zandaka7Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Zandaka7() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKbMap3Toki.Zandaka7Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKbMap3Toki' にある列 'Zandaka7' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.Zandaka7Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZandaka8() As Object
+            Get
+                Return Me(Me.tableC_ZaiKbMap3Toki.Zandaka8Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.Zandaka8Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Zandaka8() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKbMap3Toki.Zandaka8Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKbMap3Toki' にある列 'Zandaka8' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.Zandaka8Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZandaka9() As Object
+            Get
+                Return Me(Me.tableC_ZaiKbMap3Toki.Zandaka9Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.Zandaka9Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Zandaka9() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKbMap3Toki.Zandaka9Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKbMap3Toki' にある列 'Zandaka9' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.Zandaka9Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZandaka10() As Object
+            Get
+                Return Me(Me.tableC_ZaiKbMap3Toki.Zandaka10Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.Zandaka10Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Zandaka10() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKbMap3Toki.Zandaka10Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKbMap3Toki' にある列 'Zandaka10' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.Zandaka10Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZandaka11() As Object
+            Get
+                Return Me(Me.tableC_ZaiKbMap3Toki.Zandaka11Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.Zandaka11Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Zandaka11() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKbMap3Toki.Zandaka11Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKbMap3Toki' にある列 'Zandaka11' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.Zandaka11Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZandaka12() As Object
+            Get
+                Return Me(Me.tableC_ZaiKbMap3Toki.Zandaka12Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.Zandaka12Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Zandaka12() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKbMap3Toki.Zandaka12Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKbMap3Toki' にある列 'Zandaka12' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKbMap3Toki.Zandaka12Column.ColumnName) = value
             End Set
         End Property
         
@@ -677,6 +1195,18 @@ Partial Public Class CZaiKbMap3TokiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsBumonNameNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKbMap3Toki.BumonNameColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetBumonNameNull()
+            Me(Me.tableC_ZaiKbMap3Toki.BumonNameColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsKamokuCodeCharNull() As Boolean
             Return Me.IsNull(Me.tableC_ZaiKbMap3Toki.KamokuCodeCharColumn.ColumnName)
         End Function
@@ -689,6 +1219,18 @@ Partial Public Class CZaiKbMap3TokiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKamokuHyojiNameNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKbMap3Toki.KamokuHyojiNameColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKamokuHyojiNameNull()
+            Me(Me.tableC_ZaiKbMap3Toki.KamokuHyojiNameColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsKishuZandakaNull() As Boolean
             Return Me.IsNull(Me.tableC_ZaiKbMap3Toki.KishuZandakaColumn.ColumnName)
         End Function
@@ -697,6 +1239,150 @@ Partial Public Class CZaiKbMap3TokiData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetKishuZandakaNull()
             Me(Me.tableC_ZaiKbMap3Toki.KishuZandakaColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZandaka1Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKbMap3Toki.Zandaka1Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZandaka1Null()
+            Me(Me.tableC_ZaiKbMap3Toki.Zandaka1Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZandaka2Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKbMap3Toki.Zandaka2Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZandaka2Null()
+            Me(Me.tableC_ZaiKbMap3Toki.Zandaka2Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZandaka3Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKbMap3Toki.Zandaka3Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZandaka3Null()
+            Me(Me.tableC_ZaiKbMap3Toki.Zandaka3Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZandaka4Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKbMap3Toki.Zandaka4Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZandaka4Null()
+            Me(Me.tableC_ZaiKbMap3Toki.Zandaka4Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZandaka5Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKbMap3Toki.Zandaka5Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZandaka5Null()
+            Me(Me.tableC_ZaiKbMap3Toki.Zandaka5Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZandaka6Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKbMap3Toki.Zandaka6Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZandaka6Null()
+            Me(Me.tableC_ZaiKbMap3Toki.Zandaka6Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZandaka7Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKbMap3Toki.Zandaka7Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZandaka7Null()
+            Me(Me.tableC_ZaiKbMap3Toki.Zandaka7Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZandaka8Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKbMap3Toki.Zandaka8Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZandaka8Null()
+            Me(Me.tableC_ZaiKbMap3Toki.Zandaka8Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZandaka9Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKbMap3Toki.Zandaka9Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZandaka9Null()
+            Me(Me.tableC_ZaiKbMap3Toki.Zandaka9Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZandaka10Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKbMap3Toki.Zandaka10Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZandaka10Null()
+            Me(Me.tableC_ZaiKbMap3Toki.Zandaka10Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZandaka11Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKbMap3Toki.Zandaka11Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZandaka11Null()
+            Me(Me.tableC_ZaiKbMap3Toki.Zandaka11Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZandaka12Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKbMap3Toki.Zandaka12Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZandaka12Null()
+            Me(Me.tableC_ZaiKbMap3Toki.Zandaka12Column.ColumnName) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

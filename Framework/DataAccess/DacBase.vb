@@ -9,8 +9,20 @@ Namespace Jalnorex.Ixvorio.Framework.DataAccess
     ''' </summary>
     Public MustInherit Class DacBase
 
-        ''' <summary>既定の接続文字列名</summary>
-        Protected Const ConnectionName As String = "Pap05DB"
+        ''' <summary>接続文字列名</summary>
+        Protected NotInheritable Class ConnectionName
+            ''' <summary>既定の接続文字列名</summary>
+            Public Const FINANCE_ENTRY As String = "Pap05DB"
+        End Class
+
+        ''' <summary>取得件数を制限しない既定値</summary>
+        Protected Const RECORD_NOTLIMIT_NUM_DEFAULT As Integer = 0
+
+        ''' <summary>事務所IDのパラメータ名</summary>
+        Protected Const JIMUSHO_ID As String = "@JimushoID"
+
+        ''' <summary>内部IDのパラメータ名</summary>
+        Protected Const NAIBU_ID As String = "@NaibuID"
 
         ''' <summary>SQL 中の年度置換トークン（単一データベースなので空に置き換える）</summary>
         Private Const NendoToken As String = "%NENDO%"
@@ -45,7 +57,7 @@ Namespace Jalnorex.Ixvorio.Framework.DataAccess
             Private ReadOnly m_List As New List(Of Parameter)
 
             ''' <summary>パラメータを追加する。同名があれば値を置き換える</summary>
-            Public Sub Add(ByVal parameterName As String, ByVal value As Object)
+            Public Sub Add(ByVal parameterName As String, Optional ByVal value As Object = Nothing)
                 Dim p As Parameter = Find(parameterName)
                 If p Is Nothing Then
                     m_List.Add(New Parameter(parameterName, value))
@@ -105,7 +117,7 @@ Namespace Jalnorex.Ixvorio.Framework.DataAccess
 
         ''' <summary>検索してファクトリが作ったデータセットに詰める（自前の接続、コマンド種別指定）</summary>
         Public Function ExecSelect(ByVal commandType As CommandType, ByVal sql As String, ByVal params As ParameterCollection, ByVal dsFactory As GetDataSet, Optional ByVal dataVersion As Integer = 0) As DataSet
-            Using con As SqlConnection = Connection.Create(ConnectionName)
+            Using con As SqlConnection = Connection.Create(ConnectionName.FINANCE_ENTRY)
                 con.Open()
                 Return ExecSelect(con, Nothing, commandType, sql, params, dsFactory, dataVersion)
             End Using
@@ -147,7 +159,7 @@ Namespace Jalnorex.Ixvorio.Framework.DataAccess
 
         ''' <summary>検索して 1 行ずつ変換した値の一覧を返す（自前の接続）</summary>
         Public Function ExecSelect(ByVal commandType As CommandType, ByVal sql As String, ByVal params As ParameterCollection, ByVal converter As ConvertRow, Optional ByVal dataVersion As Integer = 0) As List(Of Object)
-            Using con As SqlConnection = Connection.Create(ConnectionName)
+            Using con As SqlConnection = Connection.Create(ConnectionName.FINANCE_ENTRY)
                 con.Open()
                 Return ExecSelect(con, Nothing, commandType, sql, params, converter, dataVersion)
             End Using
@@ -180,7 +192,7 @@ Namespace Jalnorex.Ixvorio.Framework.DataAccess
 
         ''' <summary>SQL を実行して最初の行の最初の列を返す（自前の接続、コマンド種別指定）</summary>
         Public Function ExecScalar(ByVal commandType As CommandType, ByVal sql As String, ByVal params As ParameterCollection, Optional ByVal dataVersion As Integer = 0) As Object
-            Using con As SqlConnection = Connection.Create(ConnectionName)
+            Using con As SqlConnection = Connection.Create(ConnectionName.FINANCE_ENTRY)
                 con.Open()
                 Return ExecScalar(con, Nothing, commandType, sql, params, dataVersion)
             End Using
@@ -218,7 +230,7 @@ Namespace Jalnorex.Ixvorio.Framework.DataAccess
         ''' <param name="sourceTableName">データセット内のテーブル名</param>
         ''' <param name="destinationTableName">挿入先のテーブル名</param>
         Public Function ExecInsert(ByVal ds As DataSet, ByVal sourceTableName As String, ByVal destinationTableName As String, Optional ByVal dataVersion As Integer = 0) As Integer
-            Using con As SqlConnection = Connection.Create(ConnectionName)
+            Using con As SqlConnection = Connection.Create(ConnectionName.FINANCE_ENTRY)
                 con.Open()
                 Return ExecInsert(ds, sourceTableName, destinationTableName, con, Nothing, dataVersion)
             End Using
@@ -314,6 +326,15 @@ Namespace Jalnorex.Ixvorio.Framework.DataAccess
             Return String.Format("DELETE FROM {0}", ds.Tables(0).TableName) & GetWhere(params)
         End Function
 
+        ''' <summary>名前のテーブルの列名を並べる（withPrefix なら先頭に @ を付ける）</summary>
+        Public Function GetColumnInfos(ByVal ds As DataSet, ByVal withPrefix As Boolean, ByVal tableName As String) As ArrayList
+            Dim names As New ArrayList
+            For Each col As DataColumn In ds.Tables(tableName).Columns
+                names.Add(If(withPrefix, "@", String.Empty) & col.ColumnName)
+            Next
+            Return names
+        End Function
+
         ''' <summary>パラメータごとに "列 = @列" を AND でつないだ WHERE 句（パラメータなしは空）</summary>
         Private Shared Function GetWhere(ByVal params As ParameterCollection) As String
             Dim conditions As New List(Of String)
@@ -334,7 +355,7 @@ Namespace Jalnorex.Ixvorio.Framework.DataAccess
         ''' <summary>更新系 SQL を実行する。接続が Nothing なら自前で開いて閉じる</summary>
         Private Function ExecNonQuery(ByVal con As SqlConnection, ByVal trans As SqlTransaction, ByVal commandType As CommandType, ByVal sql As String, ByVal params As ParameterCollection, ByVal dataVersion As Integer) As Integer
             If con Is Nothing Then
-                Using own As SqlConnection = Connection.Create(ConnectionName)
+                Using own As SqlConnection = Connection.Create(ConnectionName.FINANCE_ENTRY)
                     own.Open()
                     Return ExecNonQuery(own, Nothing, commandType, sql, params, dataVersion)
                 End Using

@@ -292,8 +292,63 @@ namespace SqlServerStandIn
         /// <summary>Rewrites one statement's tokens for SQLite and returns its text.</summary>
         public static string Translate(List<Tok> input, ISet<string> tableVariables = null)
         {
-            var t = Pass1(Unpivot(input), tableVariables);
+            var t = Pass1(OrderByOutputNames(UnionParens(Unpivot(input))), tableVariables);
             return Join(Plus(t, 0, t.Count));
+        }
+
+        /// <summary>UNION [ALL] (SELECT ...) -> UNION [ALL] SELECT ...: SQLite takes no parentheses around a compound's members.</summary>
+        static List<Tok> UnionParens(List<Tok> input)
+        {
+            var t = new List<Tok>(input);
+            for (int i = 0; i + 1 < t.Count; i++)
+            {
+                if (!t[i].IsAny("UNION", "ALL", "EXCEPT", "INTERSECT") || t[i + 1].K != K.LP || (t[i].Is("ALL") && (i == 0 || !t[i - 1].Is("UNION")))) continue;
+                if (i + 2 >= t.Count || !t[i + 2].Is("SELECT")) continue;
+                int m = Match(t, i + 1);
+                t.RemoveAt(m);
+                t.RemoveAt(i + 1);
+            }
+            return t;
+        }
+
+        /// <summary>
+        /// SELECT a.x, ... ORDER BY x: SQL Server binds a bare ORDER BY name to the select list's column of that
+        /// name (a.x) before the tables' columns; SQLite calls it ambiguous when two tables have x. Write a.x there.
+        /// </summary>
+        static List<Tok> OrderByOutputNames(List<Tok> input)
+        {
+            int select = FindTop(input, 0, "SELECT"), order = FindTop(input, 0, "ORDER");
+            if (select < 0 || order < 0 || order + 1 >= input.Count || !input[order + 1].Is("BY") || FindTop(input, 0, "UNION", "EXCEPT", "INTERSECT") >= 0) return input;
+            int from = FindTop(input, select, "FROM");
+            if (from < 0 || from > order) return input;
+            var named = new Dictionary<string, List<Tok>>(StringComparer.OrdinalIgnoreCase);
+            var seen = new HashSet<string>(StringComparer.OrdinalIgnoreCase);
+            foreach (var item in SplitCommas(input, select + 1, from))
+            {
+                var x = item.SkipWhile(z => z.IsAny("DISTINCT", "ALL")).ToList();
+                string name = x.Count >= 1 && x[x.Count - 1].IsName ? x[x.Count - 1].T : null;
+                if (name == null) continue;
+                if (!seen.Add(name)) { named.Remove(name); continue; }
+                if (x.Count == 3 && x[0].IsName && x[1].K == K.Dot) named[name] = x;
+            }
+            var t = new List<Tok>(input.Take(order + 2));
+            int end = FindTop(input, order + 2, "LIMIT", "OFFSET", "FOR", "OPTION");
+            if (end < 0) end = input.Count;
+            var parts = SplitCommas(input, order + 2, end);
+            for (int p = 0; p < parts.Count; p++)
+            {
+                if (p > 0) t.Add(Comma);
+                var part = parts[p];
+                if (part.Count >= 1 && part[0].IsName && !Keywords.Contains(part[0].T) && (part.Count == 1 || part[1].IsAny("ASC", "DESC", "COLLATE"))
+                    && named.TryGetValue(part[0].T, out var qualified))
+                {
+                    t.AddRange(qualified);
+                    t.AddRange(part.Skip(1));
+                }
+                else t.AddRange(part);
+            }
+            t.AddRange(input.Skip(end));
+            return t;
         }
 
         /// <summary>
@@ -358,6 +413,15 @@ namespace SqlServerStandIn
                         "@@IDENTITY" => "last_insert_rowid()", "@@ROWCOUNT" => "changes()", "@@TRANCOUNT" => "tsql_trancount()",
                         "@@ERROR" => "0", "@@SPID" => "52", "@@VERSION" => "'Microsoft SQL Server (stand-in on SQLite)'", _ => "NULL",
                     }));
+                    continue;
+                }
+                if (x.Is("COLLATE") && next != null && next.IsName)
+                {
+                    // COLLATE Japanese_CS_AS etc.: case-sensitive names -> TSQL_CS, binary ones -> BINARY, others -> TSQL.
+                    string u = next.U;
+                    o.Add(x);
+                    o.Add(W(u.Contains("_BIN") ? "BINARY" : u.Contains("_CS") ? "TSQL_CS" : "TSQL"));
+                    i++;
                     continue;
                 }
                 if (x.Is("CURRENT_TIMESTAMP")) { o.AddRange(new[] { W("tsql_getdate"), LP, RP }); continue; }
@@ -453,6 +517,15 @@ namespace SqlServerStandIn
                 g.Add(t[m]);
                 items.Add(g);
                 i = m + 1;
+            }
+            // f(...) OVER (...) is one operand.
+            for (int k = 1; k + 1 < items.Count; k++)
+            {
+                if (items[k].Count != 1 || !items[k][0].Is("OVER") || items[k + 1][0].K != K.LP || items[k - 1][0].K != K.LP) continue;
+                items[k - 1].AddRange(items[k]);
+                items[k - 1].AddRange(items[k + 1]);
+                items.RemoveRange(k, 2);
+                k--;
             }
             var o = new List<Tok>();
             for (int k = 0; k < items.Count;)

@@ -372,6 +372,7 @@ namespace SqlServerStandIn
         public static void Register(SqliteConnection c, Func<int> tranCount)
         {
             c.CreateCollation("TSQL", (a, b) => Japanese.Compare(a.TrimEnd(' '), b.TrimEnd(' '), Blind));
+            c.CreateCollation("TSQL_CS", (a, b) => Japanese.Compare(a.TrimEnd(' '), b.TrimEnd(' '), Blind & ~CompareOptions.IgnoreCase));
             c.CreateFunction("tsql_rowversion", () =>
             {
                 long v, seen;
@@ -399,7 +400,9 @@ namespace SqlServerStandIn
             c.CreateFunction("tsql_round", (object v, object n) => Round(N(v), Values.ToLong(n), 0), true);
             c.CreateFunction("tsql_round", (object v, object n, object f) => Round(N(v), Values.ToLong(n), Values.ToLong(f)), true);
             c.CreateFunction("tsql_isnumeric", (object v) => N(v) is long || N(v) is double || (N(v) is string s && decimal.TryParse(s, NumberStyles.Float, Values.Inv, out _)) ? 1L : 0L, true);
-            c.CreateFunction("tsql_str", (object v) => N(v) == null ? DBNull.Value : (object)Math.Round(Values.ToDecimal(v)).ToString(Values.Inv).PadLeft(10), true);
+            c.CreateFunction("tsql_str", (object v) => Str(N(v), 10, 0), true);
+            c.CreateFunction("tsql_str", (object v, object len) => Str(N(v), Values.ToLong(len), 0), true);
+            c.CreateFunction("tsql_str", (object v, object len, object dec) => Str(N(v), Values.ToLong(len), Values.ToLong(dec)), true);
             c.CreateFunction("tsql_stuff", (object s, object start, object len, object with) => Stuff(N(s), Values.ToLong(start), Values.ToLong(len), N(with)), true);
             c.CreateFunction("tsql_year", (object v) => N(v) == null ? DBNull.Value : (object)(long)Values.ToDateTime(v).Year, true);
             c.CreateFunction("tsql_month", (object v) => N(v) == null ? DBNull.Value : (object)(long)Values.ToDateTime(v).Month, true);
@@ -446,6 +449,20 @@ namespace SqlServerStandIn
                 ? (truncate != 0 ? Math.Truncate(d * f) / f : Math.Round(d, (int)n, MidpointRounding.AwayFromZero))
                 : (truncate != 0 ? Math.Truncate(d / f) * f : Math.Round(d / f, MidpointRounding.AwayFromZero) * f);
             return v is long ? (object)(long)r : (double)r;
+        }
+
+        /// <summary>STR(v, length, decimals): v rounded to the decimals, right-aligned in length characters; '*' x length when it doesn't fit.</summary>
+        static object Str(object v, long len, long dec)
+        {
+            if (v == null) return DBNull.Value;
+            int d = (int)Math.Max(0, Math.Min(16, dec));
+            string text = Math.Round(Values.ToDecimal(v), d, MidpointRounding.AwayFromZero).ToString("F" + d, Values.Inv);
+            if (text.Length > len && d > 0)
+            {
+                d = (int)Math.Max(0, len - text.IndexOf('.') - 1);
+                text = Math.Round(Values.ToDecimal(v), d, MidpointRounding.AwayFromZero).ToString("F" + d, Values.Inv);
+            }
+            return text.Length > len ? new string('*', (int)Math.Max(0, len)) : text.PadLeft((int)len);
         }
 
         static object Stuff(object s, long start, long len, object with)
