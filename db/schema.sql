@@ -1296,6 +1296,7 @@ CREATE TABLE [V_ZaiShiwakeDenpyoInput] (
     [KariSearchCode] int NULL,
     [KashiSearchCode] int NULL,
     [KariKamokuCode] int NULL,
+    [KariKamokuCodeChar] nvarchar(100) NULL,
     [KariKamokuName] nvarchar(100) NULL,
     [KariHyojiName] nvarchar(100) NULL,
     [KariHojoShiyoKbn] bit NULL,
@@ -1318,6 +1319,7 @@ CREATE TABLE [V_ZaiShiwakeDenpyoInput] (
     [KariSeikyuKbnName2] nvarchar(100) NULL,
     [KariSeikyuKbnName3] nvarchar(100) NULL,
     [KashiKamokuCode] int NULL,
+    [KashiKamokuCodeChar] nvarchar(100) NULL,
     [KashiKamokuName] nvarchar(100) NULL,
     [KashiHyojiName] nvarchar(100) NULL,
     [KashiHojoShiyoKbn] bit NULL,
@@ -1844,7 +1846,7 @@ CREATE TABLE [M_ZaiBumonKamokuZandaka] (
 CREATE TABLE [M_ZaiBumonNinzuMenseki] (
     [JimushoID] nvarchar(20) NOT NULL,
     [NaibuID] int NOT NULL,
-    [Tsuki13] nvarchar(100) NULL,
+    [Tsuki13] int NULL,
     [BumonNaibuID] int NOT NULL,
     [SetteiKbn] nvarchar(2) NOT NULL,
     [Tsuki1] int NULL,
@@ -2587,7 +2589,6 @@ CREATE TABLE [M_ZaiGokeiKamoku] (
     [GokeiCodeChar] nvarchar(100) NULL,
     [HyojiName] nvarchar(100) NULL,
     [YosoKbn] nvarchar(2) NULL,
-    [KamokuCodeChar] nvarchar(100) NULL,
     [HojoCode] nvarchar(20) NULL,
     [GokeiCode] int NULL,
     [KariKashiKbn] nvarchar(2) NULL,
@@ -3144,6 +3145,7 @@ CREATE TABLE [M_ZaiKazeiKbn] (
     [NaibuID] int NOT NULL,
     [KazeiYukoKbn] nvarchar(2) NULL,
     [SeikyuYukoKbn] nvarchar(2) NULL,
+    [KariKashiKbn] nvarchar(2) NULL,
     [HyojiName1] nvarchar(100) NULL,
     [HyojiName3] nvarchar(100) NULL,
     [HyojiName2] nvarchar(100) NULL,
@@ -4164,11 +4166,20 @@ CREATE TABLE [M_ZaiProjectHaifuHassei] (
     [LastUpdateTime] datetime NULL
 );
 
--- M_ZaiProjectHaifuRitsu: columns from the SQL of ZaiProjectHaifuRitsuDac.vb
+-- M_ZaiProjectHaifuRitsu: columns from the SQL of ZaiProjectHaifuRitsuDac.vb, ZaiPjHaifugakuResultDac.vb
 CREATE TABLE [M_ZaiProjectHaifuRitsu] (
     [JimushoID] nvarchar(20) NULL,
     [NaibuID] int NULL,
     [KiKbn] nvarchar(2) NULL,
+    [KansetsuhiNaibuID] int NULL,
+    [BumonNaibuID] int NULL,
+    [Tsukisu] int NULL,
+    [HaifuRitsu] decimal(9,4) NULL,
+    [HaifuRitsuKessanNashi] decimal(9,4) NULL,
+    [HasuFutan] decimal(15,0) NULL,
+    [HasuFutanKessanNashi] decimal(15,0) NULL,
+    [HaifuKijunGaku] decimal(15,0) NULL,
+    [HaifuKijunGakuKessanNashi] decimal(15,0) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -4853,7 +4864,7 @@ CREATE TABLE [M_ZaiZenshaNinzu] (
     [JimushoID] nvarchar(20) NOT NULL,
     [NaibuID] int NOT NULL,
     [KiKbn] nvarchar(2) NOT NULL,
-    [Tsuki13] nvarchar(100) NULL,
+    [Tsuki13] int NULL,
     [SetteiKbn] nvarchar(2) NOT NULL,
     [Tsuki12] int NULL,
     [ShikinGuriJisseki13] nvarchar(100) NULL,
@@ -5170,7 +5181,12 @@ CREATE TABLE [V_ZaiShiwakeDenpyoOutput] (
     [Kingaku] decimal(15,0) NULL,
     [DeleteKbn] bit NULL,
     [KessanKbn] nvarchar(2) NULL,
+    [InputSortNumber] int NULL,
     [DenpyoDate] datetime NULL,
+    [KariKamokuNaibuID] int NULL,
+    [KashiKamokuNaibuID] int NULL,
+    [KariKamokuCodeChar] nvarchar(100) NULL,
+    [KashiKamokuCodeChar] nvarchar(100) NULL,
     [KariKazeiKbn] int NULL,
     [KashiKazeiKbn] int NULL,
     [DenpyoNumber] int NULL

@@ -117,6 +117,20 @@ Public Class ZaiShConst
         Henkan70 = 16
         Kojo30 = 17
         Henkan30 = 18
+
+        '同じ区分の別名（呼び出し側の名前）
+        None = Shiire
+        Henkanhin = Henkan
+        ShiharaiTaikaTento = Tokushi
+        ShiharaiTaikaChukai = TokuHen
+        ShiireUriage80 = Kojo80
+        HenkanKin80 = Henkan80
+        ShiireUriage50 = Kojo50
+        HenkanKin50 = Henkan50
+        ShiireUriage70 = Kojo70
+        HenkanKin70 = Henkan70
+        ShiireUriage30 = Kojo30
+        HenkanKin30 = Henkan30
     End Enum
 
     ''' <summary>
@@ -137,6 +151,43 @@ Public Class ZaiShConst
         Reiwa2Nen4Gatsu = 5 '2020/03/26 令和2年4月から新申告書様式変更
 
         Reiwa5Nen10Gatsu = 6 '令和5年10月1日新様式
+
+        '同じ様式の別名（呼び出し側の名前）
+        Shinkokusho_OLD_YOSHIKI = Heisei9Nen4Gatsu
+        Shinkokusho_1ST_YOSHIKI = Heisei26Nen4Gatsu
+        Shinkokusho_2ND_YOSHIKI = Heisei27Nen4Gatsu
+        Shinkokusho_3RD_YOSHIKI = Heisei27Nen10Gatsu
+        Shinkokusho_4TH_YOSHIKI = Reiwa1stNen10Gatsu
+        Shinkokusho_5TH_YOSHIKI = Reiwa2Nen4Gatsu
+        Shinkokusho_6TH_YOSHIKI = Reiwa5Nen10Gatsu
+        Tanitsu = Heisei9Nen4Gatsu
+        Kukubun20Per = Heisei26Nen4Gatsu
+        Kukubun30Per = Heisei27Nen4Gatsu
+        Kukubun100Per = Heisei27Nen10Gatsu
+        Kukubun10Per8Per = Reiwa1stNen10Gatsu
+        Kukubun10Per8PerKeigen = Reiwa2Nen4Gatsu
+        Chowa1Gou = Heisei9Nen4Gatsu
+        Chowa2Gou = Heisei26Nen4Gatsu
+        Chowa3Gou = Heisei27Nen4Gatsu
+        Chowa3GouGenmen = Heisei27Nen10Gatsu
+        Chowa4Gou = Reiwa1stNen10Gatsu
+        Chowa5Gou = Reiwa2Nen4Gatsu
+        yr24_aug = Heisei9Nen4Gatsu
+        yr24_sep = Heisei26Nen4Gatsu
+        yr24_nov_26_mar = Heisei27Nen4Gatsu
+        yr99_dec = Heisei27Nen10Gatsu
+        Hon19kou = Heisei26Nen4Gatsu
+        Hon19kou2 = Heisei27Nen4Gatsu
+        Hon23kouKikansetto = Heisei27Nen10Gatsu
+        Hon26Kou = Reiwa1stNen10Gatsu
+        Hon30Kou = Reiwa5Nen10Gatsu
+        Bunkatsu_Kojin = Reiwa1stNen10Gatsu
+        Bunkatsu_Hojin = Reiwa2Nen4Gatsu
+        Reiwa2Nen_New_AfterPlan = Reiwa2Nen4Gatsu
+
+        '期間から決まらない区分（様式の値と重ならない番号）
+        Kanni = 7
+        Sonota = 8
     End Enum
 
     ''' <summary>

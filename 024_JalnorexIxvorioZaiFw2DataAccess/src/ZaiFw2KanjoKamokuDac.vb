@@ -36,7 +36,7 @@ Public Class ZaiFw2KanjoKamokuDac
     ''' <param name="trans"></param>
     ''' <param name="dataVersion"></param>
     ''' <returns></returns>
-    Public Function SelectInfo(jimushoID As String, komonsakiNaibuID As Integer, kamokuShiyoKbn As String, bumonShiyoKubun As Boolean,
+    Public Overloads Function SelectInfo(jimushoID As String, komonsakiNaibuID As Integer, kamokuShiyoKbn As String, bumonShiyoKubun As Boolean,
                                 Optional ByVal con As SqlConnection = Nothing, Optional ByVal trans As SqlTransaction = Nothing, Optional dataVersion As Integer = 0) As ZaiKanjoKamokuData
         Dim exParams As New DacBase.ParameterCollection
 

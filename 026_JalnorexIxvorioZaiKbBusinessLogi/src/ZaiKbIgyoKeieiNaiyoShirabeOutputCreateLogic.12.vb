@@ -27,7 +27,7 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
     ''' <param name="igyoShikinguriJissekiMeisaiData">資金繰り実績(金額・構成比)_現行</param>
     ''' <param name="yukoKbn">有効区分</param>
     ''' <returns>資金繰り実績(金額・構成比)_現行</returns>
-    Private Function GetIgyoShikinguriJissekiMeisaiData1(ByVal userContext As UserContextData _
+    Private Function SetIgyoShikinguriJissekiMeisaiDataSub(ByVal userContext As UserContextData _
                                                     , ByVal tsukisu As Integer _
                                                     , ByVal shoriKbn As Integer _
                                                     , ByVal igyoShikinguriJissekiMeisaiData As CZaiIgyoShikinguriJissekiMeisaiData _

@@ -31,12 +31,12 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
 
     '************************************************
     ' 処理概要：事業活動収支の内訳データ_月別の作成
-    ' 関数名　： GetIgyoShikinguriJissekiMeisaiData2
+    ' 関数名　： SetJissekiIgyoShikinguriJissekiMeisaiData
     ' 引数　　： userContext、tsukisu、igyoShikinguriJissekiMeisaiData
     ' 戻り値　：igyoShikinguriJissekiMeisaiData
     ' 処理説明： なし
     '************************************************
-    Private Function GetIgyoShikinguriJissekiMeisaiData2( _
+    Private Function SetJissekiIgyoShikinguriJissekiMeisaiData( _
         ByVal userContext As UserContextData, _
         ByVal tsukisu As Integer, _
         ByVal igyoShikinguriJissekiMeisaiData As Zai.Fw2.Data.CZaiIgyoShikinguriJissekiMeisaiData _

@@ -37,8 +37,8 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
         Dim outputStyleDac As ZaiOutputStyleDac = New ZaiOutputStyleDac()
         ' The result is kept both as the whole data set and as its first row, and the first
         ' row is taken on the next line.
-        outputStyleData = outputStyleDac.SelectInfo(userContext.JimushoID,
-                                    userContext.Komonsaki.NaibuID)
+        outputStyleData = DirectCast(outputStyleDac.SelectInfo(userContext.JimushoID,
+                                    userContext.Komonsaki.NaibuID), ZaiOutputStyleData)
         ' Indexes row 0 with no count check, so at least one output style row must exist for
         ' this office and client pair. If none exists, this throws and none of the later data
         ' is loaded.
@@ -49,17 +49,17 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
         ' The cast makes SelectInfo bind through the ZaiZenshaNinzuDac type, so a member in
         ' ZaiFw2ZenshaNinzuDac that only shadows SelectInfo is not called here; an override
         ' still runs.
-        zenshaNinzuData = DirectCast(zaiZenshaNinzuDac, ZaiZenshaNinzuDac).SelectInfo(userContext.JimushoID,
-                                                   userContext.Komonsaki.NaibuID)
+        zenshaNinzuData = DirectCast(DirectCast(zaiZenshaNinzuDac, ZaiZenshaNinzuDac).SelectInfo(userContext.JimushoID,
+                                                   userContext.Komonsaki.NaibuID), Zai.Fw.Data.ZaiZenshaNinzuData)
 
         '資金・材料
         Dim zaiShikinGuriDac As ZaiShikinGuriDac = New ZaiShikinGuriDac()
-        shikinGuriData = zaiShikinGuriDac.SelectInfo(userContext.JimushoID,
-                                                       userContext.Komonsaki.NaibuID)
+        shikinGuriData = DirectCast(zaiShikinGuriDac.SelectInfo(userContext.JimushoID,
+                                                       userContext.Komonsaki.NaibuID), Zai.Fw.Data.ZaiShikinGuriData)
 
         zaiBasicInfoDac = New ZaiBasicInfoDac()
-        basicInfoData = zaiBasicInfoDac.SelectInfo(userContext.JimushoID,
-                                                      userContext.Komonsaki.NaibuID)
+        basicInfoData = DirectCast(zaiBasicInfoDac.SelectInfo(userContext.JimushoID,
+                                                      userContext.Komonsaki.NaibuID), Zai.Fw.Data.ZaiBasicInfoData)
 
         ' Unlike the output style and office rows, the basic info row is optional. With no
         ' row, gyoshuKbn is not assigned and keeps its existing value.
@@ -69,8 +69,8 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
 
         ' 事業所情報マスタ
         cmmJimushoInfoDac = New CmmJimushoInfoDac
-        jimushoInfoData = cmmJimushoInfoDac.SelectInfo(userContext.JimushoID,
-                                                userContext.Komonsaki.NaibuID)
+        jimushoInfoData = DirectCast(cmmJimushoInfoDac.SelectInfo(userContext.JimushoID,
+                                                userContext.Komonsaki.NaibuID), CmmJimushoInfoData)
 
         ' 使用している名称を連結する
         ZaiFwCommonLogic.ClearJimushoName(userContext, jimushoInfoData)

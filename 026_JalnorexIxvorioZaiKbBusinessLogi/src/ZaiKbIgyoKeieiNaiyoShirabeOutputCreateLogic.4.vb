@@ -16,12 +16,12 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
     Private Sub CallSummaryKamokuZandaka(userContext As UserContextData)
         ' 当期・前期・前々期の残高を取得する(科目単位)
         Dim zandakaLogic = New Fw2.BusinessLogic.ZaiFw2ZandakaLogic
-        ' The three calls share one userContext, so StatementKind alone picks the period. Each
+        ' The three calls share one userContext, so kiKbn alone picks the period (1 current, 2 previous, 3 two years back). Each
         ' table is built once and reused by every summary call below. All three must exist before
         ' the first GetSummaryKamokuZandaka call.
-        Dim tokiKamokuZandakaData = zandakaLogic.CreateKanjoAndHojoZandakaTable(userContext, Contract.ConstantCode.StatementKind.PL)
-        Dim zenkiKamokuZandakaData = zandakaLogic.CreateKanjoAndHojoZandakaTable(userContext, Contract.ConstantCode.StatementKind.PLofPreviousYear)
-        Dim zenzenkiKamokuZandakaData = zandakaLogic.CreateKanjoAndHojoZandakaTable(userContext, Contract.ConstantCode.StatementKind.PLofTwoPreviousYears)
+        Dim tokiKamokuZandakaData = zandakaLogic.CreateKanjoAndHojoZandakaTable(userContext, 1)
+        Dim zenkiKamokuZandakaData = zandakaLogic.CreateKanjoAndHojoZandakaTable(userContext, 2)
+        Dim zenzenkiKamokuZandakaData = zandakaLogic.CreateKanjoAndHojoZandakaTable(userContext, 3)
 
         ' The Count check reads the table passed as the fourth argument after this call. The call
         ' and its check must stay together and in this order. That pairing repeats for every range

@@ -595,7 +595,7 @@ Partial Public Class CZaiBumonGyosekiHyokaOutputMeisaiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiBumonGyosekiHyokaOutputMeisaiRow(ByVal GyoRenban As Integer, ByVal Edaban As Integer, ByVal KamokuName As String, ByVal TogetsuKingaku1 As String, ByVal RuikeiKingaku1 As Decimal, ByVal Kigo1 As String, ByVal TogetsuKingaku2 As String, ByVal RuikeiKingaku2 As Decimal, ByVal Kigo2 As String, ByVal TogetsuKingaku3 As String, ByVal RuikeiKingaku3 As Decimal, ByVal Kigo3 As String, ByVal TogetsuKingaku4 As String, ByVal RuikeiKingaku4 As Decimal, ByVal Kigo4 As String, ByVal TogetsuKingaku5 As String, ByVal RuikeiKingaku5 As Decimal, ByVal Kigo5 As String, ByVal TogetsuKingaku6 As String, ByVal RuikeiKingaku6 As Decimal, ByVal Kigo6 As String, ByVal Renban As Integer, ByVal Tsukisu As Integer, ByVal BumonNaibuID As Integer, ByVal JimushoID As String) As C_ZaiBumonGyosekiHyokaOutputMeisaiRow
+        Public Overloads Function AddC_ZaiBumonGyosekiHyokaOutputMeisaiRow(ByVal GyoRenban As Integer, ByVal Edaban As Integer, ByVal KamokuName As String, ByVal TogetsuKingaku1 As Decimal, ByVal RuikeiKingaku1 As Decimal, ByVal Kigo1 As String, ByVal TogetsuKingaku2 As Decimal, ByVal RuikeiKingaku2 As Decimal, ByVal Kigo2 As String, ByVal TogetsuKingaku3 As Decimal, ByVal RuikeiKingaku3 As Decimal, ByVal Kigo3 As String, ByVal TogetsuKingaku4 As Decimal, ByVal RuikeiKingaku4 As Decimal, ByVal Kigo4 As String, ByVal TogetsuKingaku5 As Decimal, ByVal RuikeiKingaku5 As Decimal, ByVal Kigo5 As String, ByVal TogetsuKingaku6 As Decimal, ByVal RuikeiKingaku6 As Decimal, ByVal Kigo6 As String, ByVal Renban As Integer, ByVal Tsukisu As Integer, ByVal BumonNaibuID As Integer, ByVal JimushoID As String) As C_ZaiBumonGyosekiHyokaOutputMeisaiRow
             Dim rowC_ZaiBumonGyosekiHyokaOutputMeisaiRow As C_ZaiBumonGyosekiHyokaOutputMeisaiRow = CType(Me.NewRow,C_ZaiBumonGyosekiHyokaOutputMeisaiRow)
             Dim columnValuesArray() As Object = New Object() {GyoRenban, Edaban, KamokuName, TogetsuKingaku1, RuikeiKingaku1, Kigo1, TogetsuKingaku2, RuikeiKingaku2, Kigo2, TogetsuKingaku3, RuikeiKingaku3, Kigo3, TogetsuKingaku4, RuikeiKingaku4, Kigo4, TogetsuKingaku5, RuikeiKingaku5, Kigo5, TogetsuKingaku6, RuikeiKingaku6, Kigo6, Renban, Tsukisu, BumonNaibuID, JimushoID}
             rowC_ZaiBumonGyosekiHyokaOutputMeisaiRow.ItemArray = columnValuesArray
@@ -656,37 +656,37 @@ Partial Public Class CZaiBumonGyosekiHyokaOutputMeisaiData
             MyBase.Columns.Add(Me.columnEdaban)
             Me.columnKamokuName = New Global.System.Data.DataColumn("KamokuName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamokuName)
-            Me.columnTogetsuKingaku1 = New Global.System.Data.DataColumn("TogetsuKingaku1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTogetsuKingaku1 = New Global.System.Data.DataColumn("TogetsuKingaku1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTogetsuKingaku1)
             Me.columnRuikeiKingaku1 = New Global.System.Data.DataColumn("RuikeiKingaku1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRuikeiKingaku1)
             Me.columnKigo1 = New Global.System.Data.DataColumn("Kigo1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKigo1)
-            Me.columnTogetsuKingaku2 = New Global.System.Data.DataColumn("TogetsuKingaku2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTogetsuKingaku2 = New Global.System.Data.DataColumn("TogetsuKingaku2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTogetsuKingaku2)
             Me.columnRuikeiKingaku2 = New Global.System.Data.DataColumn("RuikeiKingaku2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRuikeiKingaku2)
             Me.columnKigo2 = New Global.System.Data.DataColumn("Kigo2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKigo2)
-            Me.columnTogetsuKingaku3 = New Global.System.Data.DataColumn("TogetsuKingaku3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTogetsuKingaku3 = New Global.System.Data.DataColumn("TogetsuKingaku3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTogetsuKingaku3)
             Me.columnRuikeiKingaku3 = New Global.System.Data.DataColumn("RuikeiKingaku3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRuikeiKingaku3)
             Me.columnKigo3 = New Global.System.Data.DataColumn("Kigo3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKigo3)
-            Me.columnTogetsuKingaku4 = New Global.System.Data.DataColumn("TogetsuKingaku4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTogetsuKingaku4 = New Global.System.Data.DataColumn("TogetsuKingaku4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTogetsuKingaku4)
             Me.columnRuikeiKingaku4 = New Global.System.Data.DataColumn("RuikeiKingaku4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRuikeiKingaku4)
             Me.columnKigo4 = New Global.System.Data.DataColumn("Kigo4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKigo4)
-            Me.columnTogetsuKingaku5 = New Global.System.Data.DataColumn("TogetsuKingaku5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTogetsuKingaku5 = New Global.System.Data.DataColumn("TogetsuKingaku5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTogetsuKingaku5)
             Me.columnRuikeiKingaku5 = New Global.System.Data.DataColumn("RuikeiKingaku5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRuikeiKingaku5)
             Me.columnKigo5 = New Global.System.Data.DataColumn("Kigo5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKigo5)
-            Me.columnTogetsuKingaku6 = New Global.System.Data.DataColumn("TogetsuKingaku6", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTogetsuKingaku6 = New Global.System.Data.DataColumn("TogetsuKingaku6", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTogetsuKingaku6)
             Me.columnRuikeiKingaku6 = New Global.System.Data.DataColumn("RuikeiKingaku6", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRuikeiKingaku6)
@@ -923,10 +923,10 @@ Partial Public Class CZaiBumonGyosekiHyokaOutputMeisaiData
             End Set
         End Property
         
-        Public Property TogetsuKingaku1() As String
+        Public Property TogetsuKingaku1() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiBumonGyosekiHyokaOutputMeisai.TogetsuKingaku1Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBumonGyosekiHyokaOutputMeisai.TogetsuKingaku1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBumonGyosekiHyokaOutputMeisai' にある列 'TogetsuKingaku1' の値は DBNull です。", e)
                 End Try
@@ -995,10 +995,10 @@ Partial Public Class CZaiBumonGyosekiHyokaOutputMeisaiData
             End Set
         End Property
         
-        Public Property TogetsuKingaku2() As String
+        Public Property TogetsuKingaku2() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiBumonGyosekiHyokaOutputMeisai.TogetsuKingaku2Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBumonGyosekiHyokaOutputMeisai.TogetsuKingaku2Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBumonGyosekiHyokaOutputMeisai' にある列 'TogetsuKingaku2' の値は DBNull です。", e)
                 End Try
@@ -1067,10 +1067,10 @@ Partial Public Class CZaiBumonGyosekiHyokaOutputMeisaiData
             End Set
         End Property
         
-        Public Property TogetsuKingaku3() As String
+        Public Property TogetsuKingaku3() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiBumonGyosekiHyokaOutputMeisai.TogetsuKingaku3Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBumonGyosekiHyokaOutputMeisai.TogetsuKingaku3Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBumonGyosekiHyokaOutputMeisai' にある列 'TogetsuKingaku3' の値は DBNull です。", e)
                 End Try
@@ -1139,10 +1139,10 @@ Partial Public Class CZaiBumonGyosekiHyokaOutputMeisaiData
             End Set
         End Property
         
-        Public Property TogetsuKingaku4() As String
+        Public Property TogetsuKingaku4() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiBumonGyosekiHyokaOutputMeisai.TogetsuKingaku4Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBumonGyosekiHyokaOutputMeisai.TogetsuKingaku4Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBumonGyosekiHyokaOutputMeisai' にある列 'TogetsuKingaku4' の値は DBNull です。", e)
                 End Try
@@ -1211,10 +1211,10 @@ Partial Public Class CZaiBumonGyosekiHyokaOutputMeisaiData
             End Set
         End Property
         
-        Public Property TogetsuKingaku5() As String
+        Public Property TogetsuKingaku5() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiBumonGyosekiHyokaOutputMeisai.TogetsuKingaku5Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBumonGyosekiHyokaOutputMeisai.TogetsuKingaku5Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBumonGyosekiHyokaOutputMeisai' にある列 'TogetsuKingaku5' の値は DBNull です。", e)
                 End Try
@@ -1283,10 +1283,10 @@ Partial Public Class CZaiBumonGyosekiHyokaOutputMeisaiData
             End Set
         End Property
         
-        Public Property TogetsuKingaku6() As String
+        Public Property TogetsuKingaku6() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiBumonGyosekiHyokaOutputMeisai.TogetsuKingaku6Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBumonGyosekiHyokaOutputMeisai.TogetsuKingaku6Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBumonGyosekiHyokaOutputMeisai' にある列 'TogetsuKingaku6' の値は DBNull です。", e)
                 End Try

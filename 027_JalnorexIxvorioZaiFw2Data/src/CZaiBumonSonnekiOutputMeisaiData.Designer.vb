@@ -307,6 +307,30 @@ Partial Public Class CZaiBumonSonnekiOutputMeisaiData
         
         Private columnKoseihi6 As Global.System.Data.DataColumn
         
+        Private columnHasseiKingaku2 As Global.System.Data.DataColumn
+        
+        Private columnRuikeiKingaku2 As Global.System.Data.DataColumn
+        
+        Private columnKoseihi2 As Global.System.Data.DataColumn
+        
+        Private columnHasseiKingaku3 As Global.System.Data.DataColumn
+        
+        Private columnRuikeiKingaku3 As Global.System.Data.DataColumn
+        
+        Private columnKoseihi3 As Global.System.Data.DataColumn
+        
+        Private columnHasseiKingaku4 As Global.System.Data.DataColumn
+        
+        Private columnRuikeiKingaku4 As Global.System.Data.DataColumn
+        
+        Private columnKoseihi4 As Global.System.Data.DataColumn
+        
+        Private columnHasseiKingaku5 As Global.System.Data.DataColumn
+        
+        Private columnRuikeiKingaku5 As Global.System.Data.DataColumn
+        
+        Private columnKoseihi5 As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -479,6 +503,102 @@ Partial Public Class CZaiBumonSonnekiOutputMeisaiData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HasseiKingaku2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHasseiKingaku2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RuikeiKingaku2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRuikeiKingaku2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Koseihi2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKoseihi2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HasseiKingaku3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHasseiKingaku3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RuikeiKingaku3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRuikeiKingaku3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Koseihi3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKoseihi3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HasseiKingaku4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHasseiKingaku4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RuikeiKingaku4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRuikeiKingaku4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Koseihi4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKoseihi4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HasseiKingaku5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHasseiKingaku5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RuikeiKingaku5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRuikeiKingaku5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Koseihi5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKoseihi5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -515,9 +635,9 @@ Partial Public Class CZaiBumonSonnekiOutputMeisaiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiBumonSonnekiOutputMeisaiRow(ByVal Edaban As Integer, ByVal Tsukisu As Integer, ByVal KasenKbn As String, ByVal HasseiKingaku1 As String, ByVal RuikeiKingaku1 As Decimal, ByVal GyoRenban As Integer, ByVal TitleKbn As Integer, ByVal Kakko1 As String, ByVal Kakko2 As String, ByVal KamokuName As String, ByVal KamokuCode As Integer, ByVal AmikakeKbn As String, ByVal Koseihi1 As String, ByVal Renban As Integer, ByVal HasseiKingaku6 As String, ByVal RuikeiKingaku6 As Decimal, ByVal Koseihi6 As String) As C_ZaiBumonSonnekiOutputMeisaiRow
+        Public Overloads Function AddC_ZaiBumonSonnekiOutputMeisaiRow(ByVal Edaban As Integer, ByVal Tsukisu As Integer, ByVal KasenKbn As String, ByVal HasseiKingaku1 As Decimal, ByVal RuikeiKingaku1 As Decimal, ByVal GyoRenban As Integer, ByVal TitleKbn As Integer, ByVal Kakko1 As String, ByVal Kakko2 As String, ByVal KamokuName As String, ByVal KamokuCode As Integer, ByVal AmikakeKbn As String, ByVal Koseihi1 As Decimal, ByVal Renban As Integer, ByVal HasseiKingaku6 As Decimal, ByVal RuikeiKingaku6 As Decimal, ByVal Koseihi6 As Decimal, ByVal HasseiKingaku2 As Decimal, ByVal RuikeiKingaku2 As Decimal, ByVal Koseihi2 As Decimal, ByVal HasseiKingaku3 As Decimal, ByVal RuikeiKingaku3 As Decimal, ByVal Koseihi3 As Decimal, ByVal HasseiKingaku4 As Decimal, ByVal RuikeiKingaku4 As Decimal, ByVal Koseihi4 As Decimal, ByVal HasseiKingaku5 As Decimal, ByVal RuikeiKingaku5 As Decimal, ByVal Koseihi5 As Decimal) As C_ZaiBumonSonnekiOutputMeisaiRow
             Dim rowC_ZaiBumonSonnekiOutputMeisaiRow As C_ZaiBumonSonnekiOutputMeisaiRow = CType(Me.NewRow,C_ZaiBumonSonnekiOutputMeisaiRow)
-            Dim columnValuesArray() As Object = New Object() {Edaban, Tsukisu, KasenKbn, HasseiKingaku1, RuikeiKingaku1, GyoRenban, TitleKbn, Kakko1, Kakko2, KamokuName, KamokuCode, AmikakeKbn, Koseihi1, Renban, HasseiKingaku6, RuikeiKingaku6, Koseihi6}
+            Dim columnValuesArray() As Object = New Object() {Edaban, Tsukisu, KasenKbn, HasseiKingaku1, RuikeiKingaku1, GyoRenban, TitleKbn, Kakko1, Kakko2, KamokuName, KamokuCode, AmikakeKbn, Koseihi1, Renban, HasseiKingaku6, RuikeiKingaku6, Koseihi6, HasseiKingaku2, RuikeiKingaku2, Koseihi2, HasseiKingaku3, RuikeiKingaku3, Koseihi3, HasseiKingaku4, RuikeiKingaku4, Koseihi4, HasseiKingaku5, RuikeiKingaku5, Koseihi5}
             rowC_ZaiBumonSonnekiOutputMeisaiRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowC_ZaiBumonSonnekiOutputMeisaiRow)
             Return rowC_ZaiBumonSonnekiOutputMeisaiRow
@@ -557,6 +677,18 @@ Partial Public Class CZaiBumonSonnekiOutputMeisaiData
             Me.columnHasseiKingaku6 = MyBase.Columns("HasseiKingaku6")
             Me.columnRuikeiKingaku6 = MyBase.Columns("RuikeiKingaku6")
             Me.columnKoseihi6 = MyBase.Columns("Koseihi6")
+            Me.columnHasseiKingaku2 = MyBase.Columns("HasseiKingaku2")
+            Me.columnRuikeiKingaku2 = MyBase.Columns("RuikeiKingaku2")
+            Me.columnKoseihi2 = MyBase.Columns("Koseihi2")
+            Me.columnHasseiKingaku3 = MyBase.Columns("HasseiKingaku3")
+            Me.columnRuikeiKingaku3 = MyBase.Columns("RuikeiKingaku3")
+            Me.columnKoseihi3 = MyBase.Columns("Koseihi3")
+            Me.columnHasseiKingaku4 = MyBase.Columns("HasseiKingaku4")
+            Me.columnRuikeiKingaku4 = MyBase.Columns("RuikeiKingaku4")
+            Me.columnKoseihi4 = MyBase.Columns("Koseihi4")
+            Me.columnHasseiKingaku5 = MyBase.Columns("HasseiKingaku5")
+            Me.columnRuikeiKingaku5 = MyBase.Columns("RuikeiKingaku5")
+            Me.columnKoseihi5 = MyBase.Columns("Koseihi5")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -568,7 +700,7 @@ Partial Public Class CZaiBumonSonnekiOutputMeisaiData
             MyBase.Columns.Add(Me.columnTsukisu)
             Me.columnKasenKbn = New Global.System.Data.DataColumn("KasenKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKasenKbn)
-            Me.columnHasseiKingaku1 = New Global.System.Data.DataColumn("HasseiKingaku1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnHasseiKingaku1 = New Global.System.Data.DataColumn("HasseiKingaku1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHasseiKingaku1)
             Me.columnRuikeiKingaku1 = New Global.System.Data.DataColumn("RuikeiKingaku1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRuikeiKingaku1)
@@ -586,16 +718,40 @@ Partial Public Class CZaiBumonSonnekiOutputMeisaiData
             MyBase.Columns.Add(Me.columnKamokuCode)
             Me.columnAmikakeKbn = New Global.System.Data.DataColumn("AmikakeKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAmikakeKbn)
-            Me.columnKoseihi1 = New Global.System.Data.DataColumn("Koseihi1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKoseihi1 = New Global.System.Data.DataColumn("Koseihi1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKoseihi1)
             Me.columnRenban = New Global.System.Data.DataColumn("Renban", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRenban)
-            Me.columnHasseiKingaku6 = New Global.System.Data.DataColumn("HasseiKingaku6", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnHasseiKingaku6 = New Global.System.Data.DataColumn("HasseiKingaku6", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHasseiKingaku6)
             Me.columnRuikeiKingaku6 = New Global.System.Data.DataColumn("RuikeiKingaku6", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRuikeiKingaku6)
-            Me.columnKoseihi6 = New Global.System.Data.DataColumn("Koseihi6", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKoseihi6 = New Global.System.Data.DataColumn("Koseihi6", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKoseihi6)
+            Me.columnHasseiKingaku2 = New Global.System.Data.DataColumn("HasseiKingaku2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHasseiKingaku2)
+            Me.columnRuikeiKingaku2 = New Global.System.Data.DataColumn("RuikeiKingaku2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRuikeiKingaku2)
+            Me.columnKoseihi2 = New Global.System.Data.DataColumn("Koseihi2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKoseihi2)
+            Me.columnHasseiKingaku3 = New Global.System.Data.DataColumn("HasseiKingaku3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHasseiKingaku3)
+            Me.columnRuikeiKingaku3 = New Global.System.Data.DataColumn("RuikeiKingaku3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRuikeiKingaku3)
+            Me.columnKoseihi3 = New Global.System.Data.DataColumn("Koseihi3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKoseihi3)
+            Me.columnHasseiKingaku4 = New Global.System.Data.DataColumn("HasseiKingaku4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHasseiKingaku4)
+            Me.columnRuikeiKingaku4 = New Global.System.Data.DataColumn("RuikeiKingaku4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRuikeiKingaku4)
+            Me.columnKoseihi4 = New Global.System.Data.DataColumn("Koseihi4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKoseihi4)
+            Me.columnHasseiKingaku5 = New Global.System.Data.DataColumn("HasseiKingaku5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHasseiKingaku5)
+            Me.columnRuikeiKingaku5 = New Global.System.Data.DataColumn("RuikeiKingaku5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRuikeiKingaku5)
+            Me.columnKoseihi5 = New Global.System.Data.DataColumn("Koseihi5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKoseihi5)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -819,10 +975,10 @@ Partial Public Class CZaiBumonSonnekiOutputMeisaiData
             End Set
         End Property
         
-        Public Property HasseiKingaku1() As String
+        Public Property HasseiKingaku1() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku1Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBumonSonnekiOutputMeisai' にある列 'HasseiKingaku1' の値は DBNull です。", e)
                 End Try
@@ -1035,10 +1191,10 @@ Partial Public Class CZaiBumonSonnekiOutputMeisaiData
             End Set
         End Property
         
-        Public Property Koseihi1() As String
+        Public Property Koseihi1() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi1Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBumonSonnekiOutputMeisai' にある列 'Koseihi1' の値は DBNull です。", e)
                 End Try
@@ -1083,10 +1239,10 @@ Partial Public Class CZaiBumonSonnekiOutputMeisaiData
             End Set
         End Property
         
-        Public Property HasseiKingaku6() As String
+        Public Property HasseiKingaku6() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku6Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku6Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBumonSonnekiOutputMeisai' にある列 'HasseiKingaku6' の値は DBNull です。", e)
                 End Try
@@ -1131,16 +1287,304 @@ Partial Public Class CZaiBumonSonnekiOutputMeisaiData
             End Set
         End Property
         
-        Public Property Koseihi6() As String
+        Public Property Koseihi6() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi6Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi6Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBumonSonnekiOutputMeisai' にある列 'Koseihi6' の値は DBNull です。", e)
                 End Try
             End Get
             Set
                 Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi6Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHasseiKingaku2() As Object
+            Get
+                Return Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku2Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku2Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HasseiKingaku2() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku2Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBumonSonnekiOutputMeisai' にある列 'HasseiKingaku2' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku2Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NRuikeiKingaku2() As Object
+            Get
+                Return Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.RuikeiKingaku2Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.RuikeiKingaku2Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property RuikeiKingaku2() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.RuikeiKingaku2Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBumonSonnekiOutputMeisai' にある列 'RuikeiKingaku2' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.RuikeiKingaku2Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKoseihi2() As Object
+            Get
+                Return Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi2Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi2Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Koseihi2() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi2Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBumonSonnekiOutputMeisai' にある列 'Koseihi2' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi2Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHasseiKingaku3() As Object
+            Get
+                Return Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku3Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku3Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HasseiKingaku3() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku3Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBumonSonnekiOutputMeisai' にある列 'HasseiKingaku3' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku3Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NRuikeiKingaku3() As Object
+            Get
+                Return Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.RuikeiKingaku3Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.RuikeiKingaku3Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property RuikeiKingaku3() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.RuikeiKingaku3Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBumonSonnekiOutputMeisai' にある列 'RuikeiKingaku3' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.RuikeiKingaku3Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKoseihi3() As Object
+            Get
+                Return Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi3Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi3Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Koseihi3() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi3Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBumonSonnekiOutputMeisai' にある列 'Koseihi3' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi3Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHasseiKingaku4() As Object
+            Get
+                Return Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku4Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku4Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HasseiKingaku4() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku4Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBumonSonnekiOutputMeisai' にある列 'HasseiKingaku4' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku4Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NRuikeiKingaku4() As Object
+            Get
+                Return Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.RuikeiKingaku4Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.RuikeiKingaku4Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property RuikeiKingaku4() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.RuikeiKingaku4Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBumonSonnekiOutputMeisai' にある列 'RuikeiKingaku4' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.RuikeiKingaku4Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKoseihi4() As Object
+            Get
+                Return Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi4Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi4Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Koseihi4() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi4Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBumonSonnekiOutputMeisai' にある列 'Koseihi4' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi4Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHasseiKingaku5() As Object
+            Get
+                Return Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku5Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku5Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HasseiKingaku5() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku5Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBumonSonnekiOutputMeisai' にある列 'HasseiKingaku5' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku5Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NRuikeiKingaku5() As Object
+            Get
+                Return Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.RuikeiKingaku5Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.RuikeiKingaku5Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property RuikeiKingaku5() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.RuikeiKingaku5Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBumonSonnekiOutputMeisai' にある列 'RuikeiKingaku5' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.RuikeiKingaku5Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKoseihi5() As Object
+            Get
+                Return Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi5Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi5Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Koseihi5() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi5Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBumonSonnekiOutputMeisai' にある列 'Koseihi5' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi5Column.ColumnName) = value
             End Set
         End Property
         
@@ -1346,6 +1790,150 @@ Partial Public Class CZaiBumonSonnekiOutputMeisaiData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetKoseihi6Null()
             Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi6Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHasseiKingaku2Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku2Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHasseiKingaku2Null()
+            Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku2Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsRuikeiKingaku2Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiBumonSonnekiOutputMeisai.RuikeiKingaku2Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetRuikeiKingaku2Null()
+            Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.RuikeiKingaku2Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKoseihi2Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi2Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKoseihi2Null()
+            Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi2Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHasseiKingaku3Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku3Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHasseiKingaku3Null()
+            Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku3Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsRuikeiKingaku3Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiBumonSonnekiOutputMeisai.RuikeiKingaku3Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetRuikeiKingaku3Null()
+            Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.RuikeiKingaku3Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKoseihi3Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi3Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKoseihi3Null()
+            Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi3Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHasseiKingaku4Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku4Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHasseiKingaku4Null()
+            Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku4Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsRuikeiKingaku4Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiBumonSonnekiOutputMeisai.RuikeiKingaku4Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetRuikeiKingaku4Null()
+            Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.RuikeiKingaku4Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKoseihi4Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi4Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKoseihi4Null()
+            Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi4Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHasseiKingaku5Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku5Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHasseiKingaku5Null()
+            Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.HasseiKingaku5Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsRuikeiKingaku5Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiBumonSonnekiOutputMeisai.RuikeiKingaku5Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetRuikeiKingaku5Null()
+            Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.RuikeiKingaku5Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKoseihi5Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi5Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKoseihi5Null()
+            Me(Me.tableC_ZaiBumonSonnekiOutputMeisai.Koseihi5Column.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

@@ -65,6 +65,8 @@ Public Class ZaiFw2Const
             Reparseable = 2
             ''' <summary>ロック中</summary>
             Lock = 3
+            ''' <summary>通常 (no status: the control's default, the same as None)</summary>
+            Normal = 0
         End Enum
 
     End Class

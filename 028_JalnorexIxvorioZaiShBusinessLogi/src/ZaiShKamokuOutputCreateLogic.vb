@@ -200,7 +200,7 @@ Public Class ZaiShKamokuOutputCreateLogic
         shKamokuOutputGokeiData = ShKamokuOutputGokei(userContext, outputiKamoku, shKamokuOutputMeisaiRow, shKamokuOutputMeisaiData, kamokuHani)
 
         Dim ashikomuShKamokuOutputGokei As New CZaiKamokuOutputGokeiData
-        ashikomuShKamokuOutputGokei = AshikomuShKamokuOutputGokei(shKamokuOutputGokeiData, kamokuHani, kariukeShohizei, karibaraiShohizei)
+        ashikomuShKamokuOutputGokei = Me.AshikomuShKamokuOutputGokei(shKamokuOutputGokeiData, kamokuHani, kariukeShohizei, karibaraiShohizei)
 
         ' The sorted detail rows are copied into the dataset returned as
         ' ShKamokuOutputMeisaiDs.

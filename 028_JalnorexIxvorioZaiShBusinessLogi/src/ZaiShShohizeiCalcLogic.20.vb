@@ -151,7 +151,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
         targetRowShinkokushoKani("KaniKingaku10") = (maxValuecode10per)
 
         '----項目番号15は分割計算結果の値を転記----
-        targetRowShinkokushoKani("KaniKingaku15") = targetRowZaiDivideVR051CalcData.NShinkokushoKani_KaniKingaku15
+        targetRowShinkokushoKani("KaniKingaku15") = targetRowZaiDivideVR051Calc.NShinkokushoKani_KaniKingaku15
 
         '----項目番号16は前期の課税売上高と輸出売上高を足した値を転記----
         If zenkiZenzenkiShohizeigakuData.M_ZaiZenkiZenzenkiShohizeigaku.Count > 0 Then

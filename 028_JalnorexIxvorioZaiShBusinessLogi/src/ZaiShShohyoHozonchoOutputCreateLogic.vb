@@ -40,7 +40,7 @@ Public Class ZaiShShohyoHozonchoOutputCreateLogic
 
         Dim data1 As New CZaiShiwakeSearchKekkaInfoData
 
-        Dim shiwakeSearchKekkaInfo As CZaiShiwakeSearchKekkaInfoData = (New ZaiFw2DenpyoSearchLogic).ShiwakeSearch(userContext, shohyoHozonchoInputData.SearchJyoken)
+        Dim shiwakeSearchKekkaInfo As CZaiShiwakeSearchKekkaInfoData = (New ZaiFw2DenpyoSearchLogic).ShiwakeSearch(userContext, shohyoHozonchoInputData.SearchJyoken, True)
         If shiwakeSearchKekkaInfo.C_ZaiShiwakeSearchKekkaInfo.Count = 0 Then
             resultData = MakeErrorResultData(resultData)
             Return resultData

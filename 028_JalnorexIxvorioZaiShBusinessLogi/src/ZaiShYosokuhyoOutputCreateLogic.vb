@@ -181,7 +181,7 @@ Public Class ZaiShYosokuhyoOutputCreateLogic
                 yokukiWariai(CInt(fkajo)) = juzonWariai * refZeiritsuRate.Wariai
                 yokuyokukiWariai(CInt(fkajo)) = kazeiShisanWariai * refZeiritsuRate.Wariai
 
-                For Each rate In allZeiritsuRates.Values.Where(Function(x) x.FromDate = refZeiritsuRate.FromDate AndAlso x.ZeiritsuKbn <> refZeiritsuRate.ZeiritsuKbn)
+                For Each rate As ZeiritsuRateInfo In allZeiritsuRates.Values.Where(Function(x) x.FromDate = refZeiritsuRate.FromDate AndAlso x.ZeiritsuKbn <> refZeiritsuRate.ZeiritsuKbn)
                     tokiWariai(CInt(rate.ZeiritsuKbn)) = kazeiWariai * rate.Wariai
                     yokukiWariai(CInt(rate.ZeiritsuKbn)) = juzonWariai * rate.Wariai
                     yokuyokukiWariai(CInt(rate.ZeiritsuKbn)) = kazeiShisanWariai * rate.Wariai

@@ -146,7 +146,7 @@ Public Class ZaiFw2DeleteCheckLogic
         End If
 
         'fintech 20181212 start
-        Using inputBasicInfoData As ZaiBasicInfoData = New ZaiBasicInfoDac().SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0)
+        Using inputBasicInfoData As ZaiBasicInfoData = DirectCast(New ZaiBasicInfoDac().SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0), ZaiBasicInfoData)
 
             ' The mapping checks run only when a basic-info row exists and its FintechShiyoKbn
             ' is true. With no data, no row or the flag off, the department passes once the
@@ -319,7 +319,7 @@ Public Class ZaiFw2DeleteCheckLogic
         End If
         'fintech 20181212 start
 
-        Dim inputBasicInfoData As ZaiBasicInfoData = New ZaiBasicInfoDac().SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0)
+        Dim inputBasicInfoData As ZaiBasicInfoData = DirectCast(New ZaiBasicInfoDac().SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0), ZaiBasicInfoData)
         ' The receipt, deposit/withdrawal and bank mappings and the fintech info row are
         ' consulted only when the first basic-info row has FintechShiyoKbn set. Otherwise the
         ' subsidiary account passes after the temporary-voucher check.
@@ -372,7 +372,7 @@ Public Class ZaiFw2DeleteCheckLogic
 
             'fintech
             Dim zaiFintechInfoDac As ZaiFintechInfoDac = New ZaiFintechInfoDac
-            Dim zaiFintechInfoData As ZaiFintechInfoData = zaiFintechInfoDac.SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0)
+            Dim zaiFintechInfoData As ZaiFintechInfoData = DirectCast(zaiFintechInfoDac.SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0), ZaiFintechInfoData)
             ' Only row 0 of the fintech info is compared. When the table has no rows, this
             ' final check is skipped.
             If zaiFintechInfoData.M_ZaiFintechInfo.Rows.Count > 0 Then
@@ -553,7 +553,7 @@ Public Class ZaiFw2DeleteCheckLogic
             Return messageID
         End If
 
-        Dim zaiBasicInfoData1 As ZaiBasicInfoData = New ZaiBasicInfoDac().SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0)
+        Dim zaiBasicInfoData1 As ZaiBasicInfoData = DirectCast(New ZaiBasicInfoDac().SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0), ZaiBasicInfoData)
         ' The mapping and fintech-info checks run only when the first basic-info row has
         ' FintechShiyoKbn set.
         If (zaiBasicInfoData1.M_ZaiBasicInfo(0).FintechShiyoKbn) Then
@@ -605,7 +605,7 @@ Public Class ZaiFw2DeleteCheckLogic
 
             'fintech
             Dim zaiFintechInfoDac As ZaiFintechInfoDac = New ZaiFintechInfoDac
-            Dim zaiFintechInfoData As ZaiFintechInfoData = zaiFintechInfoDac.SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0)
+            Dim zaiFintechInfoData As ZaiFintechInfoData = DirectCast(zaiFintechInfoDac.SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0), ZaiFintechInfoData)
             If zaiFintechInfoData.M_ZaiFintechInfo.Rows.Count > 0 Then
                 ' For an account, only the account IDs are compared. An account set as the
                 ' receipt target is therefore blocked whatever subsidiary the target uses.
@@ -701,7 +701,7 @@ Public Class ZaiFw2DeleteCheckLogic
 
                     ' Basic info is read again for each department in the list, and its
                     ' FintechShiyoKbn decides whether that department's mapping checks run.
-                    Dim inputBasicInfoData As ZaiBasicInfoData = New ZaiBasicInfoDac().SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0)
+                    Dim inputBasicInfoData As ZaiBasicInfoData = DirectCast(New ZaiBasicInfoDac().SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0), ZaiBasicInfoData)
                     If inputBasicInfoData.M_ZaiBasicInfo(0).FintechShiyoKbn Then
                         '財務Fintechマッピング(領収)データアクセスオブジェクトのインスタンス化
                         Dim zaiFintechMappingReceiptDac As ZaiFintechMappingReceiptDac = New ZaiFintechMappingReceiptDac

@@ -166,7 +166,7 @@ Public Class ZaiFw2ShiwakeListInputControlLogic : Inherits BusinessLogicBase
             Next
 
             Dim _IdoRenId As Integer = 0
-            _IdoRenId += New Zai.Fw.DataAccess.ZaiShiwakeDenpyoDac().ExecMarge(data.ShiwakeDenpyoData, usercontext.JimushoID, usercontext.Komonsaki.NaibuID, , , , _Con, _Trans, usercontext.SubSystemVersion, usercontext.User.UserID)
+            _IdoRenId += New Zai.Fw.DataAccess.ZaiShiwakeDenpyoDac().ExecMarge(data.ShiwakeDenpyoData, usercontext.JimushoID, usercontext.Komonsaki.NaibuID, String.Empty, , , _Con, _Trans, usercontext.SubSystemVersion, usercontext.User.UserID)
 
             ' Gives each staged history row a Renban one above the highest already stored for
             ' its JimushoID, NaibuID and SerialNumber. If history already holds Renban 1 to 3
@@ -183,10 +183,10 @@ Public Class ZaiFw2ShiwakeListInputControlLogic : Inherits BusinessLogicBase
                     vbTab & "t1.JimushoID=t0.JimushoID AND t1.NaibuID=t0.NaibuID AND t1.SerialNumber=t0.SerialNumber"
             ' #MargeData is a session temp table, so this SQL must run on _Con inside the same
             ' merge.
-            _IdoRenId += New Zai.Fw.DataAccess.ZaiHistoryDac().ExecMarge(data.HistoryData, usercontext.JimushoID, usercontext.Komonsaki.NaibuID, , , ,
+            _IdoRenId += New Zai.Fw.DataAccess.ZaiHistoryDac().ExecMarge(data.HistoryData, usercontext.JimushoID, usercontext.Komonsaki.NaibuID, String.Empty, , ,
                 _ExecSQL, _Con, _Trans, usercontext.SubSystemVersion, usercontext.User.UserID)
-            _IdoRenId += New Zai.Fw.DataAccess.ZaiFusenDac().ExecMarge(data.FusenData, usercontext.JimushoID, usercontext.Komonsaki.NaibuID, , , , _Con, _Trans, usercontext.SubSystemVersion, usercontext.User.UserID)
-            _IdoRenId += New Zai.Fw.DataAccess.ZaiShiwakeDenpyoExtensionDac().ExecMarge(data.ShiwakeExtensionData, usercontext.JimushoID, usercontext.Komonsaki.NaibuID, , , , _Con, _Trans, usercontext.SubSystemVersion, usercontext.User.UserID)
+            _IdoRenId += New Zai.Fw.DataAccess.ZaiFusenDac().ExecMarge(data.FusenData, usercontext.JimushoID, usercontext.Komonsaki.NaibuID, String.Empty, , , _Con, _Trans, usercontext.SubSystemVersion, usercontext.User.UserID)
+            _IdoRenId += New Zai.Fw.DataAccess.ZaiShiwakeDenpyoExtensionDac().ExecMarge(data.ShiwakeExtensionData, usercontext.JimushoID, usercontext.Komonsaki.NaibuID, String.Empty, , , _Con, _Trans, usercontext.SubSystemVersion, usercontext.User.UserID)
 
             _Trans.Commit()
 
@@ -204,6 +204,15 @@ Public Class ZaiFw2ShiwakeListInputControlLogic : Inherits BusinessLogicBase
                 _Con.Close()
             End If
         End Try
+    End Function
+
+    ''' <summary>
+    ''' 登録番号指定による仕訳リスト情報の取得（期間・入力区分・登録番号で絞り、並びは基本情報の仕訳ソート順）
+    ''' </summary>
+    Public Function GetShiwakeListBySerialNumber(ByVal userContext As UserContextData, ByVal fromDate As Date, ByVal toDate As Date, ByVal inputKbn As Integer, ByVal basicInfoDs As Jalnorex.Ixvorio.Zai.Fw.Data.ZaiBasicInfoData, ByVal serialNumber() As Integer) As Jalnorex.Ixvorio.Zai.Fw.Data.CZaiTannitsuInfoData
+        Return New ZaiFw2ShiwakeDenpyoDac().SelectInfoFw2ZaiTannitsuInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID, fromDate, toDate, inputKbn,
+                                                                         basicInfoDs.M_ZaiBasicInfo(0).ShiwakeSortNumber, serialNumber,
+                                                                         Nothing, Nothing, Nothing, userContext.SubSystemVersion)
     End Function
 
 End Class

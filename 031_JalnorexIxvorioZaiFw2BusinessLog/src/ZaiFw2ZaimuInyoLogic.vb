@@ -2858,7 +2858,7 @@ Public Class ZaiFw2ZaimuInyoLogic
         ' When the flag is off, the three datasets are not loaded. Callers then skip
         ' SetKakuchoData, which needs them.
         If uchiwakeshoShiyoKbn Then
-            Me.fukaKamokuSettei = DirectCast(New ZaiFukaInfoKamokuSetteiDac().SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID, Nothing, Nothing, 0), ZaiFukaInfoKamokuSetteiData)
+            Me.fukaKamokuSettei = DirectCast(New ZaiFukaInfoKamokuSetteiDac().SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID), ZaiFukaInfoKamokuSetteiData)
 
             Me.kakuchoKanjo = DirectCast(New ZaiKakuchoKanjoKusDac().SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID, Nothing, Nothing, 0), ZaiKakuchoKanjoKusData)
 

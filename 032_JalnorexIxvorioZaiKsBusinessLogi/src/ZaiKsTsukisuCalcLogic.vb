@@ -30,7 +30,7 @@ Public Class ZaiKsTsukisuCalcLogic
     ''' <param name="kikbn">期区分 1：当期 2：前期</param>
     ''' <returns>算出された月数</returns>
     ''' <remarks></remarks>
-    Public Function ConvertNengetsuToTsukisu(ByVal userContext As UserContextData, ByVal checkdate As Date, ByVal kikbn As ZaiFwConst.KiKbn) As Integer
+    Public Overloads Function ConvertNengetsuToTsukisu(ByVal userContext As UserContextData, ByVal checkdate As Date, ByVal kikbn As ZaiFwConst.KiKbn) As Integer
         ' Stays 0 when checkdate falls inside no period row, so callers get 0 rather than an
         ' exception.
         Dim tsukisu = 0

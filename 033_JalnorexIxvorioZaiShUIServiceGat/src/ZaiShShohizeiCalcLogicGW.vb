@@ -105,7 +105,7 @@ Public Class ZaiShShohizeiCalcLogicGW
 	End Function
 
 	Public Function ShohizeiCalc(userContext As UserContextData, totalShohizeiDenpyoKekkaInfoData As CZaiTotalShohizeiDenpyoKekkaInfoData, jigyoBunruiCalcKekkaInfoData As CZaiJigyoBunruiCalcKekkaInfoData, jigyoBunruiCalcKekkaInfo2Data As CZaiJigyoBunruiCalcKekkaInfo2Data,
-															 zaiDivideJudgementData As CZaiDivideJudgementData, zaiDivideVR051CalcData As CZaiDivideVR051CalcData, fromMonth As [Integer], toMonth As [Integer], shohizeiSystemUpdateKbn As [Boolean], shinkokushoKbn As Integer, isZeigakuOutput As Boolean) As ZaiShShohizeiCalcInfoData
+															 zaiDivideJudgementData As CZaiDivideJudgementData, zaiDivideVR051CalcData As CZaiDivideVR051CalcData, fromMonth As Integer, toMonth As Integer, shohizeiSystemUpdateKbn As [Boolean], shinkokushoKbn As Integer, isZeigakuOutput As Boolean) As ZaiShShohizeiCalcInfoData
 		' Both classification result types are sent, the InfoData from JigyoBunruiCalc or
 		' JigyoBunruiCalc1 and the Info2Data from the other variants, together with the divide
 		' data.
@@ -113,7 +113,7 @@ Public Class ZaiShShohizeiCalcLogicGW
 	End Function
 
 	Public Function ShohizeiCalc2(userContext As UserContextData, totalShohizeiDenpyoKekkaInfoData As CZaiTotalShohizeiDenpyoKekkaInfoData, jigyoBunruiCalcKekkaInfoData As CZaiJigyoBunruiCalcKekkaInfoData, jigyoBunruiCalcKekkaInfo2Data As CZaiJigyoBunruiCalcKekkaInfo2Data,
-																zaiDivideJudgementData As CZaiDivideJudgementData, zaiDivideVR051CalcData As CZaiDivideVR051CalcData, fromMonth As [Integer], toMonth As [Integer], shohizeiSystemUpdateKbn As [Boolean], shinkokushoKbn As Integer, isZeigakuOutput As Boolean, isKeisanHohoBetsu As Boolean) As ZaiShShohizeiCalcInfoData
+																zaiDivideJudgementData As CZaiDivideJudgementData, zaiDivideVR051CalcData As CZaiDivideVR051CalcData, fromMonth As Integer, toMonth As Integer, shohizeiSystemUpdateKbn As [Boolean], shinkokushoKbn As Integer, isZeigakuOutput As Boolean, isKeisanHohoBetsu As Boolean) As ZaiShShohizeiCalcInfoData
 		' isKeisanHohoBetsu is the only argument beyond those of ShohizeiCalc, and it is
 		' appended last so the shared prefix keeps its positions.
 		Return CType(Invoke(userContext, "ShohizeiCalc2", totalShohizeiDenpyoKekkaInfoData, jigyoBunruiCalcKekkaInfoData, jigyoBunruiCalcKekkaInfo2Data, zaiDivideJudgementData, zaiDivideVR051CalcData, fromMonth, toMonth, shohizeiSystemUpdateKbn, shinkokushoKbn, isZeigakuOutput,

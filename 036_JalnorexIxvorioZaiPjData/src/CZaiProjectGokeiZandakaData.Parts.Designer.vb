@@ -183,6 +183,12 @@ Partial Public Class CZaiProjectGokeiZandakaData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub AddC_ZaiProjectGokeiZandakaRow(ByVal row As C_ZaiProjectGokeiZandakaRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property JimushoIDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnJimushoID

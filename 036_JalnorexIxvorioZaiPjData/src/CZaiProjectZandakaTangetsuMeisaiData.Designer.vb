@@ -495,7 +495,7 @@ Partial Public Class CZaiProjectZandakaTangetsuMeisaiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiProjectZandakaTangetsuMeisaiRow(ByVal BumonCode As String, ByVal KasenKbn As String, ByVal HyoKbn As Integer, ByVal GyoRenban As Integer, ByVal GyoKbn As Integer, ByVal BumonName As String, ByVal MeishoKakkoHidari As String, ByVal MeishoKakkoMigi As String, ByVal KamokuCode As Integer, ByVal ZengetsuZandaka As Decimal, ByVal KarikataHasseiGaku As Decimal, ByVal KashikataHasseiGaku As Decimal, ByVal TogetsuZandaka As Decimal, ByVal AmikakeKbn As String, ByVal KamokuName As String) As C_ZaiProjectZandakaTangetsuMeisaiRow
+        Public Overloads Function AddC_ZaiProjectZandakaTangetsuMeisaiRow(ByVal BumonCode As String, ByVal KasenKbn As Integer, ByVal HyoKbn As Integer, ByVal GyoRenban As Integer, ByVal GyoKbn As String, ByVal BumonName As String, ByVal MeishoKakkoHidari As String, ByVal MeishoKakkoMigi As String, ByVal KamokuCode As String, ByVal ZengetsuZandaka As Decimal, ByVal KarikataHasseiGaku As Decimal, ByVal KashikataHasseiGaku As Decimal, ByVal TogetsuZandaka As Decimal, ByVal AmikakeKbn As Integer, ByVal KamokuName As String) As C_ZaiProjectZandakaTangetsuMeisaiRow
             Dim rowC_ZaiProjectZandakaTangetsuMeisaiRow As C_ZaiProjectZandakaTangetsuMeisaiRow = CType(Me.NewRow,C_ZaiProjectZandakaTangetsuMeisaiRow)
             Dim columnValuesArray() As Object = New Object() {BumonCode, KasenKbn, HyoKbn, GyoRenban, GyoKbn, BumonName, MeishoKakkoHidari, MeishoKakkoMigi, KamokuCode, ZengetsuZandaka, KarikataHasseiGaku, KashikataHasseiGaku, TogetsuZandaka, AmikakeKbn, KamokuName}
             rowC_ZaiProjectZandakaTangetsuMeisaiRow.ItemArray = columnValuesArray
@@ -542,13 +542,13 @@ Partial Public Class CZaiProjectZandakaTangetsuMeisaiData
         Private Sub InitClass()
             Me.columnBumonCode = New Global.System.Data.DataColumn("BumonCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBumonCode)
-            Me.columnKasenKbn = New Global.System.Data.DataColumn("KasenKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKasenKbn = New Global.System.Data.DataColumn("KasenKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKasenKbn)
             Me.columnHyoKbn = New Global.System.Data.DataColumn("HyoKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHyoKbn)
             Me.columnGyoRenban = New Global.System.Data.DataColumn("GyoRenban", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGyoRenban)
-            Me.columnGyoKbn = New Global.System.Data.DataColumn("GyoKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGyoKbn = New Global.System.Data.DataColumn("GyoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGyoKbn)
             Me.columnBumonName = New Global.System.Data.DataColumn("BumonName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBumonName)
@@ -556,7 +556,7 @@ Partial Public Class CZaiProjectZandakaTangetsuMeisaiData
             MyBase.Columns.Add(Me.columnMeishoKakkoHidari)
             Me.columnMeishoKakkoMigi = New Global.System.Data.DataColumn("MeishoKakkoMigi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMeishoKakkoMigi)
-            Me.columnKamokuCode = New Global.System.Data.DataColumn("KamokuCode", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKamokuCode = New Global.System.Data.DataColumn("KamokuCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamokuCode)
             Me.columnZengetsuZandaka = New Global.System.Data.DataColumn("ZengetsuZandaka", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZengetsuZandaka)
@@ -566,7 +566,7 @@ Partial Public Class CZaiProjectZandakaTangetsuMeisaiData
             MyBase.Columns.Add(Me.columnKashikataHasseiGaku)
             Me.columnTogetsuZandaka = New Global.System.Data.DataColumn("TogetsuZandaka", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTogetsuZandaka)
-            Me.columnAmikakeKbn = New Global.System.Data.DataColumn("AmikakeKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAmikakeKbn = New Global.System.Data.DataColumn("AmikakeKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAmikakeKbn)
             Me.columnKamokuName = New Global.System.Data.DataColumn("KamokuName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamokuName)
@@ -745,10 +745,10 @@ Partial Public Class CZaiProjectZandakaTangetsuMeisaiData
             End Set
         End Property
         
-        Public Property KasenKbn() As String
+        Public Property KasenKbn() As Integer
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiProjectZandakaTangetsuMeisai.KasenKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiProjectZandakaTangetsuMeisai.KasenKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiProjectZandakaTangetsuMeisai' にある列 'KasenKbn' の値は DBNull です。", e)
                 End Try
@@ -817,10 +817,10 @@ Partial Public Class CZaiProjectZandakaTangetsuMeisaiData
             End Set
         End Property
         
-        Public Property GyoKbn() As Integer
+        Public Property GyoKbn() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiProjectZandakaTangetsuMeisai.GyoKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiProjectZandakaTangetsuMeisai.GyoKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiProjectZandakaTangetsuMeisai' にある列 'GyoKbn' の値は DBNull です。", e)
                 End Try
@@ -913,10 +913,10 @@ Partial Public Class CZaiProjectZandakaTangetsuMeisaiData
             End Set
         End Property
         
-        Public Property KamokuCode() As Integer
+        Public Property KamokuCode() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiProjectZandakaTangetsuMeisai.KamokuCodeColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiProjectZandakaTangetsuMeisai.KamokuCodeColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiProjectZandakaTangetsuMeisai' にある列 'KamokuCode' の値は DBNull です。", e)
                 End Try
@@ -1033,10 +1033,10 @@ Partial Public Class CZaiProjectZandakaTangetsuMeisaiData
             End Set
         End Property
         
-        Public Property AmikakeKbn() As String
+        Public Property AmikakeKbn() As Integer
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiProjectZandakaTangetsuMeisai.AmikakeKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiProjectZandakaTangetsuMeisai.AmikakeKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiProjectZandakaTangetsuMeisai' にある列 'AmikakeKbn' の値は DBNull です。", e)
                 End Try

@@ -50,11 +50,11 @@ Public Class ZaiFw2DenpyoSearchLogicGW
 	    
     End Function
 
-       Public Overloads Function ShiwakeBunriSearch(ByVal userContext As Jalnorex.Ixvorio.Framework.Data.UserContextData, ByVal searchJyoken As Jalnorex.Ixvorio.Zai.Fw2.Data.ZaiFw2SearchJyokenData, ByVal furikaeZeikomiDenKbn As Boolean, ByVal sortNumberKbn As String) As Jalnorex.Ixvorio.Zai.Fw2.Data.CZaiShiwakeSearchKekkaInfoData
+       Public Overloads Function ShiwakeBunriSearch(ByVal userContext As Jalnorex.Ixvorio.Framework.Data.UserContextData, ByVal searchJyoken As Jalnorex.Ixvorio.Zai.Fw2.Data.ZaiFw2SearchJyokenData, ByVal isZeinukiOmitSeparate As Boolean, ByVal furikaeZeikomiDenKbn As Boolean, ByVal sortNumberKbn As String) As Jalnorex.Ixvorio.Zai.Fw2.Data.CZaiShiwakeSearchKekkaInfoData
            
            ' sortNumberKbn is a String, as in ShiwakeSearchInputCheckListUse, and goes last,
            ' after furikaeZeikomiDenKbn.
-           Return CType(Me.Invoke(userContext, "ShiwakeBunriSearch", New Object() {searchJyoken, furikaeZeikomiDenKbn, sortNumberKbn}), Jalnorex.Ixvorio.Zai.Fw2.Data.CZaiShiwakeSearchKekkaInfoData)
+           Return CType(Me.Invoke(userContext, "ShiwakeBunriSearch", New Object() {searchJyoken, isZeinukiOmitSeparate, furikaeZeikomiDenKbn, sortNumberKbn}), Jalnorex.Ixvorio.Zai.Fw2.Data.CZaiShiwakeSearchKekkaInfoData)
            
        End Function
 

@@ -565,7 +565,7 @@ Partial Public Class ZaiBumonNinzuMensekiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiBumonNinzuMensekiRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal Tsuki13 As String, ByVal BumonNaibuID As Integer, ByVal SetteiKbn As String, ByVal Tsuki1 As Integer, ByVal Tsuki2 As Integer, ByVal Tsuki3 As Integer, ByVal Tsuki4 As Integer, ByVal Tsuki5 As Integer, ByVal Tsuki6 As Integer, ByVal Tsuki7 As Integer, ByVal Tsuki8 As Integer, ByVal Tsuki9 As Integer, ByVal Tsuki10 As Integer, ByVal Tsuki11 As Integer, ByVal Tsuki12 As Integer, ByVal BumonLevel As String, ByVal KyotsuhiBumon As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiBumonNinzuMensekiRow
+        Public Overloads Function AddM_ZaiBumonNinzuMensekiRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal Tsuki13 As Integer, ByVal BumonNaibuID As Integer, ByVal SetteiKbn As String, ByVal Tsuki1 As Integer, ByVal Tsuki2 As Integer, ByVal Tsuki3 As Integer, ByVal Tsuki4 As Integer, ByVal Tsuki5 As Integer, ByVal Tsuki6 As Integer, ByVal Tsuki7 As Integer, ByVal Tsuki8 As Integer, ByVal Tsuki9 As Integer, ByVal Tsuki10 As Integer, ByVal Tsuki11 As Integer, ByVal Tsuki12 As Integer, ByVal BumonLevel As String, ByVal KyotsuhiBumon As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiBumonNinzuMensekiRow
             Dim rowM_ZaiBumonNinzuMensekiRow As M_ZaiBumonNinzuMensekiRow = CType(Me.NewRow,M_ZaiBumonNinzuMensekiRow)
             Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, Tsuki13, BumonNaibuID, SetteiKbn, Tsuki1, Tsuki2, Tsuki3, Tsuki4, Tsuki5, Tsuki6, Tsuki7, Tsuki8, Tsuki9, Tsuki10, Tsuki11, Tsuki12, BumonLevel, KyotsuhiBumon, RowVersion, LastUpdateUserID, LastUpdateTime}
             rowM_ZaiBumonNinzuMensekiRow.ItemArray = columnValuesArray
@@ -627,7 +627,7 @@ Partial Public Class ZaiBumonNinzuMensekiData
             MyBase.Columns.Add(Me.columnJimushoID)
             Me.columnNaibuID = New Global.System.Data.DataColumn("NaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNaibuID)
-            Me.columnTsuki13 = New Global.System.Data.DataColumn("Tsuki13", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTsuki13 = New Global.System.Data.DataColumn("Tsuki13", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsuki13)
             Me.columnBumonNaibuID = New Global.System.Data.DataColumn("BumonNaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBumonNaibuID)
@@ -863,10 +863,10 @@ Partial Public Class ZaiBumonNinzuMensekiData
             End Set
         End Property
         
-        Public Property Tsuki13() As String
+        Public Property Tsuki13() As Integer
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki13Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki13Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiBumonNinzuMenseki' にある列 'Tsuki13' の値は DBNull です。", e)
                 End Try

@@ -859,6 +859,32 @@ Public Class ZaiFwConst
         SystemUseKi = 13
         ChoneKeikasochi = 14
         カレント期 = 15
+        ' The period after the year end (GetTsukiInfo 0); budget months of the next term.
+        KamikiTyuukann = 0
+        ' The current fiscal year (GetTsukiInfo 1, C_ZaiTsukisu accounting months 1-13, and the
+        ' year-end date in GetZeiritsuValidDate).
+        Kaikei = 1
+        KariKikan = 1
+        Second = 1
+        Shimai = 1
+        EndOfYear = 1
+        Year = 1
+        ' The year before the current one (GetTsukiInfo 2).
+        Zenki = 2
+    End Enum
+
+    ''' <summary>
+    ''' 部門or科目 (0=部門) as NenkanToTsukigakuCalc takes it.
+    ''' </summary>
+    Public Enum BumonKbn As Integer
+        Bumon = 0
+    End Enum
+
+    ''' <summary>
+    ''' KbnNameID of M_ZaiKbnNameInfo (88: the securities categories of frmZaiMsKusYukashoken).
+    ''' </summary>
+    Public Enum KbnNameID As Integer
+        YukashokenKbn = 88
     End Enum
 
     ''' <summary>

@@ -575,7 +575,7 @@ Partial Public Class ZaiZenshaNinzuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiZenshaNinzuRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal KiKbn As String, ByVal Tsuki13 As String, ByVal SetteiKbn As String, ByVal Tsuki12 As Integer, ByVal ShikinGuriJisseki13 As String, ByVal ShikinGuriJisseki13KessanNashi As String, ByVal ShikinGuriCode As String, ByVal Tsuki1 As Integer, ByVal Tsuki2 As Integer, ByVal Tsuki3 As Integer, ByVal Tsuki4 As Integer, ByVal Tsuki5 As Integer, ByVal Tsuki6 As Integer, ByVal Tsuki7 As Integer, ByVal Tsuki8 As Integer, ByVal Tsuki9 As Integer, ByVal Tsuki10 As Integer, ByVal Tsuki11 As Integer, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiZenshaNinzuRow
+        Public Overloads Function AddM_ZaiZenshaNinzuRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal KiKbn As String, ByVal Tsuki13 As Integer, ByVal SetteiKbn As String, ByVal Tsuki12 As Integer, ByVal ShikinGuriJisseki13 As String, ByVal ShikinGuriJisseki13KessanNashi As String, ByVal ShikinGuriCode As String, ByVal Tsuki1 As Integer, ByVal Tsuki2 As Integer, ByVal Tsuki3 As Integer, ByVal Tsuki4 As Integer, ByVal Tsuki5 As Integer, ByVal Tsuki6 As Integer, ByVal Tsuki7 As Integer, ByVal Tsuki8 As Integer, ByVal Tsuki9 As Integer, ByVal Tsuki10 As Integer, ByVal Tsuki11 As Integer, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiZenshaNinzuRow
             Dim rowM_ZaiZenshaNinzuRow As M_ZaiZenshaNinzuRow = CType(Me.NewRow,M_ZaiZenshaNinzuRow)
             Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, KiKbn, Tsuki13, SetteiKbn, Tsuki12, ShikinGuriJisseki13, ShikinGuriJisseki13KessanNashi, ShikinGuriCode, Tsuki1, Tsuki2, Tsuki3, Tsuki4, Tsuki5, Tsuki6, Tsuki7, Tsuki8, Tsuki9, Tsuki10, Tsuki11, RowVersion, LastUpdateUserID, LastUpdateTime}
             rowM_ZaiZenshaNinzuRow.ItemArray = columnValuesArray
@@ -640,7 +640,7 @@ Partial Public Class ZaiZenshaNinzuData
             MyBase.Columns.Add(Me.columnNaibuID)
             Me.columnKiKbn = New Global.System.Data.DataColumn("KiKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKiKbn)
-            Me.columnTsuki13 = New Global.System.Data.DataColumn("Tsuki13", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTsuki13 = New Global.System.Data.DataColumn("Tsuki13", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsuki13)
             Me.columnSetteiKbn = New Global.System.Data.DataColumn("SetteiKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSetteiKbn)
@@ -896,10 +896,10 @@ Partial Public Class ZaiZenshaNinzuData
             End Set
         End Property
         
-        Public Property Tsuki13() As String
+        Public Property Tsuki13() As Integer
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiZenshaNinzu.Tsuki13Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiZenshaNinzu.Tsuki13Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiZenshaNinzu' にある列 'Tsuki13' の値は DBNull です。", e)
                 End Try

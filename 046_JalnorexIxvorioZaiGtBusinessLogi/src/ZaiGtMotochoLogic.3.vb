@@ -101,7 +101,7 @@ Partial Public Class ZaiGtMotochoLogic
         End Select
         ' "0" means the balance grows with debits (Kari minus Kashi); any other value means it
         ' grows with credits.
-        kamokuTaishakuKbn = Me.GetKamokuSpecificInfo(userContext, zaiGtMotochoLogic, preShowKamokuNaibuID, 0, "", GetKamokuDataKeyKbn.TaishakuKbn)
+        kamokuTaishakuKbn = Me.GetKamokuSpecificInfo(userContext, zaiGtMotochoLogic, preShowKamokuNaibuID, 0, "", Zai.Fw.Data.ZaiKanjoKamokuData.KariKashiKbnType)
         dateChangeFlg = False
         ' Holds the month count of the current group; a different Tsukisuu on the next row signals
         ' a month change.
@@ -654,7 +654,7 @@ Partial Public Class ZaiGtMotochoLogic
                         preShowBumonNaibuID = cZaiMotochoResult.C_ZaiMotochoResult(i).JiBumonNaibuID
                         motogyo = cZaiMotochoResult.C_ZaiMotochoResult(i).Tsukisuu
                 End Select
-                kamokuTaishakuKbn = Me.GetKamokuSpecificInfo(userContext, zaiGtMotochoLogic, preShowKamokuNaibuID, 0, "", GetKamokuDataKeyKbn.TaishakuKbn)
+                kamokuTaishakuKbn = Me.GetKamokuSpecificInfo(userContext, zaiGtMotochoLogic, preShowKamokuNaibuID, 0, "", Zai.Fw.Data.ZaiKanjoKamokuData.KariKashiKbnType)
                 ' A group change restarts the balance at zero and lets the group's first balance
                 ' row print. A month change means the next balance row is skipped when display is
                 ' not cumulative.

@@ -18,7 +18,7 @@ Partial Public Class ZaiKaYosanKanriOutputCreateLogic
     ''' <param name="tsukisu">月数</param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Protected Function GetZandakaFromKamokuZandaka(ByVal row As CZaiKamokuZandakaYosanData.C_ZaiKamokuZandakaYosanRow, ByVal tsukisu As Integer) As Decimal
+    Protected Overloads Function GetZandakaFromKamokuZandaka(ByVal row As CZaiKamokuZandakaYosanData.C_ZaiKamokuZandakaYosanRow, ByVal tsukisu As Integer) As Decimal
 
         ' True picks the balance columns that include closing entries. False picks the
         ' KessanNashi columns, which exclude them.

@@ -151,7 +151,13 @@ Public Class ZaiKsConst
         zenzenki     '前々期
         sankimae     '三期前
         yonkimae     '四期前
+        honki = toki '本期（当期の別名）
+        Sanninme = 6 '決算年（３年目）：呼び出し側から値が決まらないため次の空き番号
     End Enum
+
+    Public Const KIKBN_TOKI As kikbn = kikbn.toki
+    Public Const KIKBN_ZENKI As kikbn = kikbn.zenki
+    Public Const KIKBN_ZENZENKI As kikbn = kikbn.zenzenki
 
     ''' <summary>
     ''' 0:自動
@@ -219,6 +225,7 @@ Public Class ZaiKsConst
         L = 0
         C = 1
         R = 2
+        All = 3
     End Enum
     Public Enum OutputShurui
         A4 = 0

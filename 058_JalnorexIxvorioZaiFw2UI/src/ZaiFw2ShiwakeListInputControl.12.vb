@@ -18,14 +18,6 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
 
 #End Region
 
-#Region " メンバープロパティ "
-    ''' <summary>
-    ''' 入力画面モード[ReceiptImportMode]が[ReceiptImportMode]または[BankFileImportMode]の場合は、画面でインスタンスしたものを設定します。
-    ''' </summary>
-    <Browsable(False), Description("入力画面モード[ReceiptImportMode]が[ReceiptImportMode]又は[BankFileImportMode]の場合は、画面でインスタンスしたものを設定します。")>
-    Public fintechUILogic As ZaiFwFintechUILogic
-#End Region
-
 #Region " Public Method "
     ''' <summary>
     ''' 入力日付が取込可能か判定

@@ -484,32 +484,13 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
 
 #Region "FintechAPIガイド"
 
-    Public Property FintechInfoResult As Fw.Data.ZaiFwFintechInfoResultModel = Nothing
 
 #Region "画像解析用データ"
-    ''' <summary>
-    ''' 画像解析APIに渡す、画像解析ごとの依頼情報
-    ''' </summary>
-    Public Property ImageAnalysisInstructData As Dictionary(Of String, ZaiFw2FintechAnalysisInstructData) = New Dictionary(Of String, ZaiFw2FintechAnalysisInstructData)
 
-    ''' <summary>
-    ''' 画像解析APIから返された結果
-    ''' </summary>
-    Private AnalysisFeedBackData As Dictionary(Of String, ZaiFwFintechAnalysisResultModel) = New Dictionary(Of String, ZaiFwFintechAnalysisResultModel)
 #End Region
 
 
 #End Region
 
-    Public Property IsImportCheckError As Boolean = False
-
-    ''' <summary>インポートマッピングデータ</summary>
-    Public Property SharedImportMapping As ZaiSharedImportMappingData = Nothing
-
-    ''' <summary>Imp用途インポート済み仕訳のデータ</summary>
-    Public Property SharedImportImportedShiwakeDenpyo As VZaiShiwakeDenpyoData = Nothing
-
-    ''' <summary>Imp用 選択されている業種タイプ</summary>
-    Public Property IndustryType As String = String.Empty
 
 End Class

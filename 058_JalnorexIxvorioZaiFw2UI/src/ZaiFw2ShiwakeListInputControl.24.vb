@@ -14,9 +14,6 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
 
 #Region "フィンテック連携関連プロパティ"
 
-    <Description("入力画面モード[ReceiptImportMode]が[ReceiptImportMode]又は[BankFileImportMode]の場合は、画面でインスタンスしたものを設定します。")>
-    <Browsable(False)>
-    Public fintechUILogic As ZaiFwFintechUILogic
 
 #End Region
 

@@ -15,13 +15,6 @@ Imports Jalnorex.Ixvorio.Zai.Fw.Data
 Partial Public Class ZaiFw2ShiwakeListInputControl
     Inherits Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwUserControlBase
 
-    <Description("入力画面モード[ReceiptImportMode]が[ReceiptImportMode]又は[BankFileImportMode]の場合は、画面でインスタンスしたものを設定します。")> _
-    <Browsable(False)> _
-    Public fintechUILogic As Zai.Fw.UI.ZaiFwFintechUILogic
-
-    <Description("通帳カード明細取込時、フィードバックを行うための解析データを設定します。")> _
-    <Browsable(False)> _
-    Public AnalysisFeedBackData As Dictionary(Of String, Zai.Fw.Data.ZaiFwFintechAnalysisResultModel)
 
     ''' <summary>
     ''' Sends the corrections for one scanned document, built from its journal lines keyed by

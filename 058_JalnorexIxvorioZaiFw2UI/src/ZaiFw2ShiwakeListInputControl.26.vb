@@ -4,13 +4,6 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 
 Partial Public Class ZaiFw2ShiwakeListInputControl
     Inherits Fw.UI.ZaiFwUserControlBase
-    ''' <summary>
-    ''' 入力画面モード[ReceiptImportMode]が[ReceiptImportMode]又は[BankFileImportMode]の場合は、画面でインスタンスしたものを設定します。 
-    ''' </summary>
-
-    <System.ComponentModel.Browsable(False)>
-    <System.ComponentModel.Description("入力画面モード[ReceiptImportMode]が[ReceiptImportMode]又は[BankFileImportMode]の場合は、画面でインスタンスしたものを設定します。")>
-    Public fintechUILogic As ZaiFwFintechUILogic
 
     ''' <summary>
     ''' BankFileFeedBack

@@ -18,10 +18,6 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
     '-------------------------------------------------------------------------------
     '   プロパティ
     '-------------------------------------------------------------------------------
-    ''' <summary>
-    ''' 伝票シートがシート取り込み時のチェックエラーかの設定
-    ''' </summary>
-    Public Property IsImportCheckError As Boolean
 
 #Region " dgdDenpyo event "
 

@@ -195,7 +195,7 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
     Private _ShiwakeExtensionData As ZaiShiwakeDenpyoExtensionData
 
     ''' <summary> 画像解析指示データ</summary>
-    Private _ImageAnalysisInstructData As Dictionary(Of String, ZaiFw2FintechAnalysisInstructData)
+    Private _ImageAnalysisInstructData As Dictionary(Of String, ZaiFw2FintechAnalysisInstructData) = New Dictionary(Of String, ZaiFw2FintechAnalysisInstructData)
 
     ''' <summary>
     ''' The host fills this before a passbook or card statement import, so the analysis results are
@@ -203,7 +203,7 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
     ''' </summary>
     <Browsable(False)>
     <Description("通帳カード明細取込時、フィードバックを行うための解析データを設定します。")>
-    Public AnalysisFeedBackData As Dictionary(Of String, ZaiFwFintechAnalysisResultModel)
+    Public AnalysisFeedBackData As Dictionary(Of String, ZaiFwFintechAnalysisResultModel) = New Dictionary(Of String, ZaiFwFintechAnalysisResultModel)
 
     Private _FintechYosoReverseConvertReceiptData As ZaiFintechYosoReverseConvertReceiptData
 
@@ -223,7 +223,7 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
     Private _SharedImportImportedShiwakeDenpyo As VZaiShiwakeDenpyoData
 
     ''' <summary>業種区分</summary>
-    Private _IndustryType As String
+    Private _IndustryType As String = String.Empty
 
     Private _IsImportCheckError As Boolean
 

@@ -54,8 +54,8 @@ Public Class ZaiSpTekiyoInyoInfoBusinessLogic
         Dim zaiSpTekiyoInyoInfoDac As New Sp.DataAccess.ZaiSpTekiyoInyoInfoDac
         ' True asks for the outside-use flag and False for the period-end flag, as the
         ' assignments below show.
-        Dim isKeikasochiOutSide As Boolean = zaiSpTekiyoInyoInfoDac.GetInvoiceKeikasochiUse(userContext.JimushoID, komonsakiRows(0).NaibuID, True)
-        Dim isKeikasochiKimatu As Boolean = zaiSpTekiyoInyoInfoDac.GetInvoiceKeikasochiUse(userContext.JimushoID, komonsakiRows(0).NaibuID, False)
+        Dim isKeikasochiOutSide As List(Of Integer) = zaiSpTekiyoInyoInfoDac.GetInvoiceKeikasochiUse(userContext.JimushoID, komonsakiRows(0).NaibuID, True)
+        Dim isKeikasochiKimatu As List(Of Integer) = zaiSpTekiyoInyoInfoDac.GetInvoiceKeikasochiUse(userContext.JimushoID, komonsakiRows(0).NaibuID, False)
 
         resultData.UseKeikasochiOutSide = isKeikasochiOutSide
         resultData.UseKeikasochiKimatsu = isKeikasochiKimatu
@@ -87,7 +87,7 @@ Public Class ZaiSpTekiyoInyoInfoBusinessLogic
         Dim tekiyoInfoResultDac As New Sp.DataAccess.ZaiSpTekiyoInyoInfoResultDac
         Dim tekiyoInfoResultData As Sp.Data.ZaiSpTekiyoInfoResultData = tekiyoInfoResultDac.GetData(userContext, inyomotoKomonsakiNaibuID, rensoKbn, keyKbn, codeKbn, jishoKbn, hojoKbn)
 
-        Dim splitDate As DateTime = Fw.BusinessLogic.ZaiFwCommonLogic.GetZeiritsuValidDate(userContext)
+        Dim splitDate As DateTime = Fw.BusinessLogic.ZaiFwCommonLogic.GetZeiritsuValidDate(userContext, Fw.Data.ZaiFwConst.KiKbn.Toki)
 
         ' Both category lists are built from splitDate and the destination's
         ' transition-measure flags, not the source's. The master list also takes the current

@@ -565,7 +565,7 @@ Partial Public Class CZaiGokeiKamokuYosanKakuchoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiGokeiKamokuYosanKakuchoRow(ByVal NenYosanGaku As Decimal, ByVal YosanGaku1 As Decimal, ByVal YosanGaku2 As Decimal, ByVal YosanGaku3 As Decimal, ByVal YosanGaku4 As Decimal, ByVal YosanGaku5 As Decimal, ByVal YosanGaku6 As Decimal, ByVal YosanGaku7 As Decimal, ByVal YosanGaku8 As Decimal, ByVal YosanGaku9 As Decimal, ByVal YosanGaku10 As Decimal, ByVal YosanGaku11 As Decimal, ByVal YosanGaku12 As Decimal, ByVal GokeiNaibuID As Integer, ByVal KakuchoHyoKbn As String, ByVal GyoRenban As Integer, ByVal GokeiCode As Integer, ByVal HyojiName As String, ByVal HyoKbn As Integer, ByVal LevelKbn As Integer, ByVal SeifuKbn As String, ByVal ShukeisakiNaibuID As Integer) As C_ZaiGokeiKamokuYosanKakuchoRow
+        Public Overloads Function AddC_ZaiGokeiKamokuYosanKakuchoRow(ByVal NenYosanGaku As Decimal, ByVal YosanGaku1 As Decimal, ByVal YosanGaku2 As Decimal, ByVal YosanGaku3 As Decimal, ByVal YosanGaku4 As Decimal, ByVal YosanGaku5 As Decimal, ByVal YosanGaku6 As Decimal, ByVal YosanGaku7 As Decimal, ByVal YosanGaku8 As Decimal, ByVal YosanGaku9 As Decimal, ByVal YosanGaku10 As Decimal, ByVal YosanGaku11 As Decimal, ByVal YosanGaku12 As Decimal, ByVal GokeiNaibuID As Integer, ByVal KakuchoHyoKbn As Integer, ByVal GyoRenban As Integer, ByVal GokeiCode As Integer, ByVal HyojiName As String, ByVal HyoKbn As String, ByVal LevelKbn As Integer, ByVal SeifuKbn As String, ByVal ShukeisakiNaibuID As Integer) As C_ZaiGokeiKamokuYosanKakuchoRow
             Dim rowC_ZaiGokeiKamokuYosanKakuchoRow As C_ZaiGokeiKamokuYosanKakuchoRow = CType(Me.NewRow,C_ZaiGokeiKamokuYosanKakuchoRow)
             Dim columnValuesArray() As Object = New Object() {NenYosanGaku, YosanGaku1, YosanGaku2, YosanGaku3, YosanGaku4, YosanGaku5, YosanGaku6, YosanGaku7, YosanGaku8, YosanGaku9, YosanGaku10, YosanGaku11, YosanGaku12, GokeiNaibuID, KakuchoHyoKbn, GyoRenban, GokeiCode, HyojiName, HyoKbn, LevelKbn, SeifuKbn, ShukeisakiNaibuID}
             rowC_ZaiGokeiKamokuYosanKakuchoRow.ItemArray = columnValuesArray
@@ -645,7 +645,7 @@ Partial Public Class CZaiGokeiKamokuYosanKakuchoData
             MyBase.Columns.Add(Me.columnYosanGaku12)
             Me.columnGokeiNaibuID = New Global.System.Data.DataColumn("GokeiNaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGokeiNaibuID)
-            Me.columnKakuchoHyoKbn = New Global.System.Data.DataColumn("KakuchoHyoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKakuchoHyoKbn = New Global.System.Data.DataColumn("KakuchoHyoKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKakuchoHyoKbn)
             Me.columnGyoRenban = New Global.System.Data.DataColumn("GyoRenban", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGyoRenban)
@@ -653,7 +653,7 @@ Partial Public Class CZaiGokeiKamokuYosanKakuchoData
             MyBase.Columns.Add(Me.columnGokeiCode)
             Me.columnHyojiName = New Global.System.Data.DataColumn("HyojiName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHyojiName)
-            Me.columnHyoKbn = New Global.System.Data.DataColumn("HyoKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnHyoKbn = New Global.System.Data.DataColumn("HyoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHyoKbn)
             Me.columnLevelKbn = New Global.System.Data.DataColumn("LevelKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLevelKbn)
@@ -1148,10 +1148,10 @@ Partial Public Class CZaiGokeiKamokuYosanKakuchoData
             End Set
         End Property
         
-        Public Property KakuchoHyoKbn() As String
+        Public Property KakuchoHyoKbn() As Integer
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiGokeiKamokuYosanKakucho.KakuchoHyoKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiGokeiKamokuYosanKakucho.KakuchoHyoKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiGokeiKamokuYosanKakucho' にある列 'KakuchoHyoKbn' の値は DBNull です。", e)
                 End Try
@@ -1244,10 +1244,10 @@ Partial Public Class CZaiGokeiKamokuYosanKakuchoData
             End Set
         End Property
         
-        Public Property HyoKbn() As Integer
+        Public Property HyoKbn() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiGokeiKamokuYosanKakucho.HyoKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiGokeiKamokuYosanKakucho.HyoKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiGokeiKamokuYosanKakucho' にある列 'HyoKbn' の値は DBNull です。", e)
                 End Try

@@ -565,7 +565,7 @@ Partial Public Class CZaiKamokuYosanKakuchoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiKamokuYosanKakuchoRow(ByVal NenYosanGaku As Decimal, ByVal YosanGaku1 As Decimal, ByVal YosanGaku2 As Decimal, ByVal YosanGaku3 As Decimal, ByVal YosanGaku4 As Decimal, ByVal YosanGaku5 As Decimal, ByVal YosanGaku6 As Decimal, ByVal YosanGaku7 As Decimal, ByVal YosanGaku8 As Decimal, ByVal YosanGaku9 As Decimal, ByVal YosanGaku10 As Decimal, ByVal YosanGaku11 As Decimal, ByVal YosanGaku12 As Decimal, ByVal KamokuNaibuID As Integer, ByVal KakuchoHyoKbn As String, ByVal GyoRenban As Integer, ByVal KamokuCode As Integer, ByVal HyojiName As String, ByVal TotalHyoKbn As String, ByVal TotalLevelKbn As Integer, ByVal TotalSeifuKbn As String, ByVal ShukeisakiNaibuID As Integer) As C_ZaiKamokuYosanKakuchoRow
+        Public Overloads Function AddC_ZaiKamokuYosanKakuchoRow(ByVal NenYosanGaku As Decimal, ByVal YosanGaku1 As Decimal, ByVal YosanGaku2 As Decimal, ByVal YosanGaku3 As Decimal, ByVal YosanGaku4 As Decimal, ByVal YosanGaku5 As Decimal, ByVal YosanGaku6 As Decimal, ByVal YosanGaku7 As Decimal, ByVal YosanGaku8 As Decimal, ByVal YosanGaku9 As Decimal, ByVal YosanGaku10 As Decimal, ByVal YosanGaku11 As Decimal, ByVal YosanGaku12 As Decimal, ByVal KamokuNaibuID As Integer, ByVal KakuchoHyoKbn As Integer, ByVal GyoRenban As Integer, ByVal KamokuCode As Integer, ByVal HyojiName As String, ByVal TotalHyoKbn As String, ByVal TotalLevelKbn As Integer, ByVal TotalSeifuKbn As String, ByVal ShukeisakiNaibuID As Integer) As C_ZaiKamokuYosanKakuchoRow
             Dim rowC_ZaiKamokuYosanKakuchoRow As C_ZaiKamokuYosanKakuchoRow = CType(Me.NewRow,C_ZaiKamokuYosanKakuchoRow)
             Dim columnValuesArray() As Object = New Object() {NenYosanGaku, YosanGaku1, YosanGaku2, YosanGaku3, YosanGaku4, YosanGaku5, YosanGaku6, YosanGaku7, YosanGaku8, YosanGaku9, YosanGaku10, YosanGaku11, YosanGaku12, KamokuNaibuID, KakuchoHyoKbn, GyoRenban, KamokuCode, HyojiName, TotalHyoKbn, TotalLevelKbn, TotalSeifuKbn, ShukeisakiNaibuID}
             rowC_ZaiKamokuYosanKakuchoRow.ItemArray = columnValuesArray
@@ -645,7 +645,7 @@ Partial Public Class CZaiKamokuYosanKakuchoData
             MyBase.Columns.Add(Me.columnYosanGaku12)
             Me.columnKamokuNaibuID = New Global.System.Data.DataColumn("KamokuNaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamokuNaibuID)
-            Me.columnKakuchoHyoKbn = New Global.System.Data.DataColumn("KakuchoHyoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKakuchoHyoKbn = New Global.System.Data.DataColumn("KakuchoHyoKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKakuchoHyoKbn)
             Me.columnGyoRenban = New Global.System.Data.DataColumn("GyoRenban", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGyoRenban)
@@ -1148,10 +1148,10 @@ Partial Public Class CZaiKamokuYosanKakuchoData
             End Set
         End Property
         
-        Public Property KakuchoHyoKbn() As String
+        Public Property KakuchoHyoKbn() As Integer
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKamokuYosanKakucho.KakuchoHyoKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiKamokuYosanKakucho.KakuchoHyoKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKamokuYosanKakucho' にある列 'KakuchoHyoKbn' の値は DBNull です。", e)
                 End Try

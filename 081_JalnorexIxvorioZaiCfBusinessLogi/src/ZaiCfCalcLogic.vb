@@ -275,7 +275,7 @@ Public Class ZaiCfCalcLogic : Inherits BusinessLogicBase
         ' transaction, so a failed insert rolls back the delete and leaves the previous
         ' balances in place.
         Try
-            connection = Connection.Create("Pap05DB")
+            connection = Framework.DataAccess.Connection.Create("Pap05DB")
             connection.Open()
             transaction = connection.BeginTransaction
             '対象期間の消去

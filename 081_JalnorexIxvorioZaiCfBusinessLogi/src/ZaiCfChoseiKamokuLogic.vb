@@ -378,7 +378,7 @@ BIKOUGOU:
  ''' <returns>集計科目計算に必要なデータ</returns>
  Protected Overridable Function GetZaiCFChoseiKamokuInyoSetteiData(userContext As UserContextData) As ZaiCFChoseiKamokuInyoSetteiData
    Dim zaiCFChoseiKamokuInyoSetteiDac As New ZaiCFChoseiKamokuInyoSetteiDac
-   Dim dataset As ZaiCFChoseiKamokuInyoSetteiData = CType(zaiCFChoseiKamokuInyoSetteiDac.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID, Nothing, Nothing, 0), ZaiCFChoseiKamokuInyoSetteiData)
+   Dim dataset As ZaiCFChoseiKamokuInyoSetteiData = CType(zaiCFChoseiKamokuInyoSetteiDac.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID), ZaiCFChoseiKamokuInyoSetteiData)
    Return dataset
  End Function
 

@@ -43,7 +43,7 @@ Public Class ZaiCfChoseiKamokuShukeiCheckLogic
         Dim dac As New DataAccess.ZaiCfCfChoseiKamokuInyoSetteiDac
         ' The call goes through the Fw DAC type's SelectInfo. It returns the settings of every
         ' account for the office and client, not just one.
-        Return DirectCast(DirectCast(dac, Fw.DataAccess.ZaiCFChoseiKamokuInyoSetteiDac).SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID, Nothing, Nothing, 0), Fw.Data.ZaiCFChoseiKamokuInyoSetteiData)
+        Return DirectCast(DirectCast(dac, Fw.DataAccess.ZaiCFChoseiKamokuInyoSetteiDac).SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID), Fw.Data.ZaiCFChoseiKamokuInyoSetteiData)
 
     End Function
     ''' <summary>

@@ -36,31 +36,31 @@ Public Class ZaiCfKamokuOutputCreateLogic
 
         Dim cfKamokuDac As New ZaiCfCfKamokuDac
         Dim cfKamokuData As ZaiCFKamokuData
-        cfKamokuData = cfKamokuDac.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID)
+        cfKamokuData = CType(cfKamokuDac.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID), ZaiCFKamokuData)
 
         Dim cfKamokuInyoSetteiDac As New ZaiCFKamokuInyoSetteiDac
         Dim cfKamokuInyoData As ZaiCFKamokuInyoSetteiData
-        cfKamokuInyoData = cfKamokuInyoSetteiDac.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID)
+        cfKamokuInyoData = CType(cfKamokuInyoSetteiDac.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID), ZaiCFKamokuInyoSetteiData)
 
         Dim cfKanjoKamokuDac As New ZaiCFKanjoKamokuDac
         Dim cfKanjoData As ZaiCFKanjoKamokuData
-        cfKanjoData = cfKanjoKamokuDac.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID)
+        cfKanjoData = CType(cfKanjoKamokuDac.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID), ZaiCFKanjoKamokuData)
 
         Dim gokeiKamokuDac As New ZaiCfGokeiKamokuDac
         Dim gokeiData As ZaiGokeiKamokuData
-        gokeiData = gokeiKamokuDac.SelectInfoShiyoKbn(userContext.JimushoID, userContext.Komonsaki.NaibuID, True)
+        gokeiData = CType(gokeiKamokuDac.SelectInfoShiyoKbn(userContext.JimushoID, userContext.Komonsaki.NaibuID, True), ZaiGokeiKamokuData)
 
         Dim cfHojoKamokuDac As New ZaiCFHojoKamokuDac
         Dim cfHojoData As ZaiCFHojoKamokuData
-        cfHojoData = cfHojoKamokuDac.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID)
+        cfHojoData = CType(cfHojoKamokuDac.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID), ZaiCFHojoKamokuData)
 
         Dim choseiKamokuDac As New ZaiCFChoseiKamokuDac
         Dim choseiKamokuData As ZaiCFChoseiKamokuData
-        choseiKamokuData = choseiKamokuDac.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID)
+        choseiKamokuData = CType(choseiKamokuDac.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID), ZaiCFChoseiKamokuData)
 
         Dim choseiKamokuInyoSetteiDac As New ZaiCfCfChoseiKamokuInyoSetteiDac
         Dim choseiKamokuInyoData As ZaiCFChoseiKamokuInyoSetteiData
-        choseiKamokuInyoData = choseiKamokuInyoSetteiDac.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID)
+        choseiKamokuInyoData = CType(choseiKamokuInyoSetteiDac.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID), ZaiCFChoseiKamokuInyoSetteiData)
 
         Dim kbnNameDac As New ZaiCfKbnNameInfoDac
         Dim kbnData As ZaiKbnNameInfoData

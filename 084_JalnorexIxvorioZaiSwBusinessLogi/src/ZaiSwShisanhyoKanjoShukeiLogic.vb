@@ -88,7 +88,7 @@ Public Class ZaiSwShisanhyoKanjoShukeiLogic
             Next
             ' The YosoKbn values become a quoted IN list for DataTable.Select, e.g. A and B
             ' give "YosoKbn in ('A','B')".
-            Dim RangeGenkin_String As String = Join(temp.ToArray(GetType(String)), "','")
+            Dim RangeGenkin_String As String = Join(CType(temp.ToArray(GetType(String)), String()), "','")
             renkeiArray = CType(result.ShisanhyoKanjoShukeiDs.C_ZaiShisanhyoKanjoShukei.Select(String.Format("YosoKbn in ('{0}')", RangeGenkin_String)), CZaiShisanhyoKanjoShukeiData.C_ZaiShisanhyoKanjoShukeiRow())
 
             ''Shukkin, Nyukkin

@@ -27,7 +27,7 @@ Imports Jalnorex.Ixvorio.Zai.Sw.DataAccess
         Dim dac As New ZaiFw2ShiwakeDenpyoTempDac
         ' The lookup is keyed by the office, the client and the logged-in user as well as the
         ' account.
-        Dim result As Boolean = dac.SelectBunsanShokutiZandaka(userContext.JimushoID, userContext.Komonsaki.NaibuID, userContext.User.UserID, shokutiKamokuNaibuID, SubSystemVersion:=userContext.SubSystemVersion)
+        Dim result As Boolean = dac.SelectBunsanShokutiZandaka(userContext.JimushoID, userContext.Komonsaki.NaibuID, userContext.User.UserID, shokutiKamokuNaibuID, dataVersion:=userContext.SubSystemVersion)
 
         Return result
     End Function
@@ -39,6 +39,6 @@ Imports Jalnorex.Ixvorio.Zai.Sw.DataAccess
     ''' <returns>max sort number</returns>
     Public Function GetMaxInputSortNumberTemp(ByVal userContext As UserContextData, ByVal kiKbn As Integer) As Integer
         ' This is keyed the same way as above and covers only the given kiKbn.
-        Return New ZaiFw2ShiwakeDenpyoTempDac().GetMaxInputSortNumber(userContext.JimushoID, userContext.Komonsaki.NaibuID, userContext.User.UserID, kiKbn, SubSystemVersion:=userContext.SubSystemVersion)
+        Return New ZaiFw2ShiwakeDenpyoTempDac().GetMaxInputSortNumber(userContext.JimushoID, userContext.Komonsaki.NaibuID, userContext.User.UserID, kiKbn, dataVersion:=userContext.SubSystemVersion)
     End Function
 End Class

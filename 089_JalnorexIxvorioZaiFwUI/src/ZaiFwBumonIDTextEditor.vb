@@ -1,4 +1,4 @@
-Partial Class ZaiFwBumonIDTextEditor
+Partial Public Class ZaiFwBumonIDTextEditor
     Implements Framework.UI.IJalnorexErrorControl
 
     ''' <summary>

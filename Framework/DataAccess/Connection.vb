@@ -8,7 +8,7 @@ Namespace Jalnorex.Ixvorio.Framework.DataAccess
     ''' </summary>
     Public NotInheritable Class Connection
 
-        Private Sub New()
+        Public Sub New()
         End Sub
 
         ''' <summary>

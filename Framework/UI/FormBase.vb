@@ -81,6 +81,26 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
         Public Property ParentFormBase As FormBase
 
+        ''' <summary>モーダルの子画面として使う画面か</summary>
+        <DefaultValue(False), Category("Jalnorex")>
+        Public Property IsModalDialog As Boolean
+
+        ''' <summary>例外のエラーメッセージを表示します(UIUtil.ShowErrorMessage)</summary>
+        Protected Function ShowErrorMessage(ByVal message As String, ByVal ex As Exception,
+                                            Optional ByVal buttons As MessageBoxButtons = MessageBoxButtons.OK,
+                                            Optional ByVal icon As MessageBoxIcon = MessageBoxIcon.Error,
+                                            Optional ByVal writeLog As Boolean = True) As DialogResult
+            Return UIUtil.ShowErrorMessage(message, ex, buttons, icon, writeLog)
+        End Function
+
+        ''' <summary>エラーメッセージを表示します(UIUtil.ShowErrorMessage)</summary>
+        Protected Function ShowErrorMessage(ByVal message As String,
+                                            Optional ByVal buttons As MessageBoxButtons = MessageBoxButtons.OK,
+                                            Optional ByVal icon As MessageBoxIcon = MessageBoxIcon.Error,
+                                            Optional ByVal writeLog As Boolean = True) As DialogResult
+            Return UIUtil.ShowErrorMessage(message, buttons, icon, writeLog)
+        End Function
+
         ''' <summary>デザイナー上で表示されているか(実行時に生成された画面では False)</summary>
         Public Function BaseDesignMode() As Boolean
             If Me.DesignMode Then Return True

@@ -69,6 +69,12 @@ Namespace ExcelCreator
             Return Book.Sheets.Count - 1
         End Function
 
+        ''' <summary>Removes the sheet; the current sheet becomes the first one.</summary>
+        Public Sub DeleteSheet(ByVal sheetNo As Integer)
+            Book.Sheets.RemoveAt(sheetNo)
+            m_SheetNo = 0
+        End Sub
+
         ''' <summary>Name of the current sheet.</summary>
         Public Property SheetName As String
             Get

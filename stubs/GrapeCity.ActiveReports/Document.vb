@@ -41,6 +41,11 @@ Namespace GrapeCity.ActiveReports.Document
             LastOutputPath = fileName
         End Sub
 
+        ''' <summary>The pages as the readable text that Print and Save write.</summary>
+        Public Function ToText() As String
+            Return TextOutput.ToText(Me)
+        End Function
+
         ''' <summary>The file the last Print/Save/export wrote.</summary>
         Public Property LastOutputPath As String
     End Class

@@ -9,7 +9,7 @@ using SQLitePCL;
 
 namespace SqlServerStandIn
 {
-    sealed class Engine
+    sealed partial class Engine
     {
         static long lastTransactionId;
         readonly SqliteConnection connection;
@@ -51,7 +51,21 @@ namespace SqlServerStandIn
             int done = inProc ? 0xFF : 0xFD;
             try
             {
-                var statements = Blocks(SqlRewrite.Split(SqlRewrite.StripDbo(SqlRewrite.Tokenize(text))));
+                var tokens = SqlRewrite.StripDbo(SqlRewrite.Tokenize(text));
+                if (IsRoutineDefinition(tokens))
+                {
+                    // CREATE FUNCTION / CREATE PROCEDURE: the whole batch is the definition.
+                    bool defined = false;
+                    try { Define(text, tokens); defined = true; }
+                    catch (Exception e)
+                    {
+                        var te = e as TsqlException ?? new TsqlException(50000, e.Message);
+                        w.Error(te.Number, te.Message);
+                    }
+                    w.Done(done, defined ? 0 : TokenWriter.DoneError, 0, 0);
+                    return defined;
+                }
+                var statements = Blocks(SqlRewrite.Split(tokens)).Select(st => ExpandFunctions(st)).ToList();
                 bool One(Action run)
                 {
                     try { run(); return true; }

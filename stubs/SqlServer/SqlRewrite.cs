@@ -259,7 +259,7 @@ namespace SqlServerStandIn
         }
 
         /// <summary>Splits t[start..end) at commas of depth 0.</summary>
-        static List<List<Tok>> SplitCommas(List<Tok> t, int start, int end)
+        public static List<List<Tok>> SplitCommas(List<Tok> t, int start, int end)
         {
             var parts = new List<List<Tok>> { new List<Tok>() };
             int depth = 0;
@@ -292,8 +292,50 @@ namespace SqlServerStandIn
         /// <summary>Rewrites one statement's tokens for SQLite and returns its text.</summary>
         public static string Translate(List<Tok> input, ISet<string> tableVariables = null)
         {
-            var t = Pass1(OrderByOutputNames(UnionParens(Unpivot(input))), tableVariables);
+            var t = Pass1(OrderByOutputNames(UnionParens(Unpivot(EqualsAliases(input)))), tableVariables);
             return Join(Plus(t, 0, t.Count));
+        }
+
+        /// <summary>SELECT name = expr, ... (T-SQL's alias form) -> SELECT expr AS name, ... in every select list.</summary>
+        static List<Tok> EqualsAliases(List<Tok> input)
+        {
+            if (!input.Any(x => x.IsOp("="))) return input;
+            var t = new List<Tok>(input);
+            for (int s = 0; s < t.Count; s++)
+            {
+                if (!t[s].Is("SELECT")) continue;
+                int start = s + 1;
+                while (start < t.Count && t[start].IsAny("DISTINCT", "ALL")) start++;
+                if (start < t.Count && t[start].Is("TOP"))
+                {
+                    start += start + 1 < t.Count && t[start + 1].K == K.LP ? Match(t, start + 1) - start + 1 : 2;
+                    while (start < t.Count && t[start].IsAny("PERCENT", "WITH", "TIES")) start++;
+                }
+                int end = start, depth = 0;
+                for (; end < t.Count; end++)
+                {
+                    if (t[end].K == K.LP) depth++;
+                    else if (t[end].K == K.RP && --depth < 0) break;
+                    else if (depth == 0 && (t[end].K == K.Semi || t[end].IsAny("FROM", "INTO", "WHERE", "GROUP", "HAVING", "ORDER", "UNION", "EXCEPT", "INTERSECT", "OPTION", "FOR"))) break;
+                }
+                var items = SplitCommas(t, start, end);
+                if (!items.Any(i => i.Count > 2 && i[0].IsName && !i[0].Is("CASE") && i[1].IsOp("="))) continue;
+                var list = new List<Tok>();
+                foreach (var item in items)
+                {
+                    if (list.Count > 0) list.Add(Comma);
+                    if (item.Count > 2 && item[0].IsName && !item[0].Is("CASE") && item[1].IsOp("="))
+                    {
+                        list.AddRange(item.Skip(2));
+                        list.Add(W("AS"));
+                        list.Add(item[0]);
+                    }
+                    else list.AddRange(item);
+                }
+                t.RemoveRange(start, end - start);
+                t.InsertRange(start, list);
+            }
+            return t;
         }
 
         /// <summary>UNION [ALL] (SELECT ...) -> UNION [ALL] SELECT ...: SQLite takes no parentheses around a compound's members.</summary>

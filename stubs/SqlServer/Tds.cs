@@ -256,6 +256,12 @@ namespace SqlServerStandIn
                     w.U8(0x79); w.U32(0);
                     w.Done(0xFE, (more ? TokenWriter.DoneMore : 0) | (ok ? 0 : TokenWriter.DoneError), 0, 0);
                 }
+                else if (engine.HasProcedure(bare))
+                {
+                    bool ok = engine.RunProcedure(bare, args, w);
+                    w.U8(0x79); w.U32(0);
+                    w.Done(0xFE, (more ? TokenWriter.DoneMore : 0) | (ok ? 0 : TokenWriter.DoneError), 0, 0);
+                }
                 else
                 {
                     w.Error(2812, "Could not find stored procedure '" + proc + "'.");

@@ -2,8 +2,8 @@ Imports System.IO
 Imports System.Threading
 
 ''' <summary>
-''' Starts the SQL Server stand-in (stubs/SqlServer) on a fresh database made from db/schema.sql
-''' and db/seed.sql, on the port the program's Pap05DB setting names, and stops it at the end.
+''' Starts the SQL Server stand-in (stubs/SqlServer) on a fresh database made from db/schema.sql,
+''' db/routines.sql and db/seed.sql, on the port the program's Pap05DB setting names, and stops it at the end.
 ''' </summary>
 Public Class SqlServerFixture
     Implements IDisposable
@@ -18,8 +18,8 @@ Public Class SqlServerFixture
         Dim port As String = builder.DataSource.Split(","c)(1)
         Dim dll As String = Directory.GetFiles(Path.Combine(root, "stubs", "SqlServer", "bin"), "SqlServerStandIn.dll", SearchOption.AllDirectories).
             OrderByDescending(Function(f) File.GetLastWriteTimeUtc(f)).First()
-        Dim info As New ProcessStartInfo("dotnet", String.Format("""{0}"" --port {1} --db ""{2}"" --init ""{3}"" --init ""{4}""",
-            dll, port, dbFile, Path.Combine(root, "db", "schema.sql"), Path.Combine(root, "db", "seed.sql"))) With {
+        Dim info As New ProcessStartInfo("dotnet", String.Format("""{0}"" --port {1} --db ""{2}"" --init ""{3}"" --init ""{4}"" --init ""{5}""",
+            dll, port, dbFile, Path.Combine(root, "db", "schema.sql"), Path.Combine(root, "db", "routines.sql"), Path.Combine(root, "db", "seed.sql"))) With {
             .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
         server = Process.Start(info)
         Dim ready As New ManualResetEventSlim()

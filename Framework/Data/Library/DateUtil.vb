@@ -12,6 +12,12 @@ Namespace Jalnorex.Ixvorio.Framework.Library
         Public Class JapaneseEraInfo
             ''' <summary>元号番号（1:明治 … 5:令和）</summary>
             Public Property Number As Integer
+            ''' <summary>元号番号（Number と同じ）</summary>
+            Public ReadOnly Property EraNumber As Integer
+                Get
+                    Return Me.Number
+                End Get
+            End Property
             ''' <summary>元号名</summary>
             Public Property Name As String
             ''' <summary>記号（M/T/S/H/R）</summary>

@@ -5,6 +5,10 @@ Namespace Jalnorex.Ixvorio.Framework.Library
     Public Class Pap05Exception
         Inherits System.Exception
 
+        Public Sub New()
+            MyBase.New()
+        End Sub
+
         Public Sub New(ByVal message As String)
             MyBase.New(message)
         End Sub

@@ -45,6 +45,11 @@ Namespace Jalnorex.Ixvorio.Framework.Library
             WriteLine(LogLevel.Debug, message)
         End Sub
 
+        ''' <summary>書式に値を入れたトレースを重要度付きで 1 行書き出す</summary>
+        Public Sub WriteTrace(ByVal level As LogLevel, ByVal format As String, ByVal args() As Object)
+            WriteLine(level, format, args)
+        End Sub
+
     End Class
 
 End Namespace

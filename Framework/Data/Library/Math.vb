@@ -7,7 +7,7 @@ Namespace Jalnorex.Ixvorio.Framework.Library
     ''' </summary>
     Public NotInheritable Class Math
 
-        Private Sub New()
+        Public Sub New()
         End Sub
 
         ''' <summary>円周率</summary>

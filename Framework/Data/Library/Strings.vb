@@ -36,6 +36,7 @@ Namespace Jalnorex.Ixvorio.Framework.Library
         End Function
 
         ''' <summary>半角・全角の空白をすべて取り除く（Nothing は空文字）</summary>
+        <System.Runtime.CompilerServices.Extension()>
         Public Function RemoveSpace(ByVal value As String) As String
             If value Is Nothing Then Return String.Empty
             Return value.Replace(" ", String.Empty).Replace("　", String.Empty)

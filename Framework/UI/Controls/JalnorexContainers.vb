@@ -31,6 +31,55 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Inherits System.Windows.Forms.GroupBox
         Implements ISupportInitialize
 
+        ''' <summary>枠と中身の間の余白(設定すると Padding に反映します)</summary>
+        Public Class ContentPaddingInfo
+            Private ReadOnly m_Owner As JalnorexGroupBox
+            Friend Sub New(ByVal owner As JalnorexGroupBox)
+                m_Owner = owner
+            End Sub
+            Public Property Left As Integer
+                Get
+                    Return m_Owner.Padding.Left
+                End Get
+                Set(value As Integer)
+                    m_Owner.Padding = New Padding(value, m_Owner.Padding.Top, m_Owner.Padding.Right, m_Owner.Padding.Bottom)
+                End Set
+            End Property
+            Public Property Top As Integer
+                Get
+                    Return m_Owner.Padding.Top
+                End Get
+                Set(value As Integer)
+                    m_Owner.Padding = New Padding(m_Owner.Padding.Left, value, m_Owner.Padding.Right, m_Owner.Padding.Bottom)
+                End Set
+            End Property
+            Public Property Right As Integer
+                Get
+                    Return m_Owner.Padding.Right
+                End Get
+                Set(value As Integer)
+                    m_Owner.Padding = New Padding(m_Owner.Padding.Left, m_Owner.Padding.Top, value, m_Owner.Padding.Bottom)
+                End Set
+            End Property
+            Public Property Bottom As Integer
+                Get
+                    Return m_Owner.Padding.Bottom
+                End Get
+                Set(value As Integer)
+                    m_Owner.Padding = New Padding(m_Owner.Padding.Left, m_Owner.Padding.Top, m_Owner.Padding.Right, value)
+                End Set
+            End Property
+        End Class
+
+        Private m_ContentPadding As ContentPaddingInfo
+
+        Public ReadOnly Property ContentPadding As ContentPaddingInfo
+            Get
+                If m_ContentPadding Is Nothing Then m_ContentPadding = New ContentPaddingInfo(Me)
+                Return m_ContentPadding
+            End Get
+        End Property
+
         Private m_Appearance As Infragistics.Win.Appearance
         Private m_ContentAreaAppearance As Infragistics.Win.Appearance
         Private m_HeaderAppearance As Infragistics.Win.Appearance
@@ -183,6 +232,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Vertical
             Horizon = Horizontal
             VerticalLine = Vertical
+            Box
         End Enum
 
         Private m_LineColor As Color = Color.Black
@@ -236,7 +286,9 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             MyBase.OnPaint(e)
             Using p As New Pen(m_LineColor, Math.Max(1, m_LineWidth))
                 p.DashStyle = m_LineStyle
-                If m_LineType = LineTypes.Horizontal Then
+                If m_LineType = LineTypes.Box Then
+                    e.Graphics.DrawRectangle(p, 0, 0, Me.Width - 1, Me.Height - 1)
+                ElseIf m_LineType = LineTypes.Horizontal Then
                     Dim y As Integer = Me.Height \ 2
                     e.Graphics.DrawLine(p, 0, y, Me.Width, y)
                 Else

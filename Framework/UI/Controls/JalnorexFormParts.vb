@@ -409,6 +409,18 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             End Set
         End Property
 
+        Public Property Minimum As Integer
+            Get
+                Return bar.Minimum
+            End Get
+            Set(value As Integer)
+                bar.Minimum = value
+            End Set
+        End Property
+
+        ''' <summary>取消ボタンを使うか(この画面は取消ボタンを持たないため設定値として保持します)</summary>
+        Public Property UseCancel As Boolean
+
         Public Property Value As Integer
             Get
                 Return bar.Value

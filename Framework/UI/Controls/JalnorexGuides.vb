@@ -5,8 +5,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
     ''' <summary>
     ''' 入力欄に付く選択ガイド。DisplayGuide で渡されたデータ(GuideView)を ColumnFormats の列で一覧表示し、
-    ''' 選ばれた行のコード(DataIndexTargetCode 列)を対象コントロールへ設定して GuideClose(True) を通知します。
-    ''' Esc で閉じたときは GuideClose(False) です。
+    ''' 選ばれた行のコード(DataIndexTargetCode 列)を対象コントロールへ設定し、その行だけを持つデータと True で
+    ''' GuideClose を通知します。Esc で閉じたときは GuideClose(Nothing, False) です。
     ''' </summary>
     Public Class JalnorexGuide2
         Inherits System.ComponentModel.Component
@@ -41,7 +41,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Public Property Alignment As HorizontalAlignment
         End Class
 
-        Public Event GuideClose(ByVal sender As Object, ByVal e As Boolean)
+        Public Event GuideClose(ByVal selectData As DataSet, ByVal isOKClose As Boolean)
 
         ''' <summary>表示中のガイドの画面(表示していないときは Nothing)</summary>
         Protected m_GuideForm As JalnorexGuideForm2
@@ -167,14 +167,29 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             CloseGuide(True)
         End Sub
 
-        ''' <summary>ガイドを閉じ、GuideClose を通知します</summary>
+        ''' <summary>ガイドを閉じ、GuideClose を通知します(選ばれたときはその行だけを持つデータを渡します)</summary>
         Public Sub CloseGuide(ByVal selected As Boolean)
+            Dim selectData As DataSet = Nothing
+            If selected Then selectData = SelectedRowData()
             If m_GuideForm IsNot Nothing Then
                 m_GuideForm.Close()
                 m_GuideForm = Nothing
             End If
-            RaiseEvent GuideClose(Me, selected)
+            RaiseEvent GuideClose(selectData, selected)
         End Sub
+
+        ''' <summary>一覧の現在行だけを持つデータ(現在行がなければ Nothing)</summary>
+        Private Function SelectedRowData() As DataSet
+            Dim sheet As JalnorexSheetEx = DgdGuide
+            If sheet Is Nothing Then Return Nothing
+            Dim r As Integer = sheet.ActivePosition.Row
+            If r < 0 OrElse r >= GuideView.Count Then Return Nothing
+            Dim table As DataTable = GuideView.Table.Clone()
+            table.ImportRow(GuideView(r).Row)
+            Dim result As New DataSet()
+            result.Tables.Add(table)
+            Return result
+        End Function
 
         ''' <summary>列見出しのクリックで並べ替えるか</summary>
         Public Property isHeaderSort As Boolean = True
@@ -355,80 +370,13 @@ Namespace Jalnorex.Ixvorio.Framework.UI
     End Class
 
     ''' <summary>
-    ''' チェックボックス付きの一覧(項目は ListViewItem、DataSource の各行を DisplayMember で表示)
+    ''' チェックボックス付きの一覧(項目は GrapeCity.Win.Input.ListItem または文字列、DataSource の各行を DisplayMember で表示)
     ''' </summary>
     Public Class JalnorexList
-        Inherits System.Windows.Forms.ListView
-
-        Private m_DataSource As Object
-        Private m_DisplayMember As String = ""
-        Private m_ValueMember As String = ""
+        Inherits GrapeCity.Win.Input.List
 
         Public Sub New()
             MyBase.New()
-            Me.View = System.Windows.Forms.View.List
-            Me.CheckBoxes = True
-            Me.MultiSelect = False
-        End Sub
-
-        Public Property CheckOnClick As Boolean
-        Public Property FlatStyle As FlatStyle
-        Public Property ScrollBarMode As GrapeCity.Win.Input.ScrollBarMode
-        Public Property ScrollBars As ScrollBars
-        Public Property SelectionMode As SelectionMode
-        Public Property ListBoxStyle As GrapeCity.Win.Input.ListBoxStyle
-        Public Property DescriptionMember As String = ""
-        Public Property DescriptionAutoFit As Boolean
-        Public Property DescriptionWidth As Integer
-
-        Public Property DisplayMember As String
-            Get
-                Return m_DisplayMember
-            End Get
-            Set(value As String)
-                m_DisplayMember = If(value, "") : Fill()
-            End Set
-        End Property
-
-        Public Property ValueMember As String
-            Get
-                Return m_ValueMember
-            End Get
-            Set(value As String)
-                m_ValueMember = If(value, "") : Fill()
-            End Set
-        End Property
-
-        ''' <summary>表示するデータ(DataTable・DataView)</summary>
-        Public Property DataSource As Object
-            Get
-                Return m_DataSource
-            End Get
-            Set(value As Object)
-                m_DataSource = value : Fill()
-            End Set
-        End Property
-
-        Private Sub Fill()
-            Dim view As DataView = If(TryCast(m_DataSource, DataView), If(TypeOf m_DataSource Is DataTable, DirectCast(m_DataSource, DataTable).DefaultView, Nothing))
-            If view Is Nothing Then Return
-            Me.BeginUpdate()
-            Me.Items.Clear()
-            For Each r As DataRowView In view
-                Dim text As String = If(m_DisplayMember <> "" AndAlso view.Table.Columns.Contains(m_DisplayMember), Convert.ToString(r(m_DisplayMember)), Convert.ToString(r(0)))
-                Dim item As New ListViewItem(text)
-                item.Tag = If(m_ValueMember <> "" AndAlso view.Table.Columns.Contains(m_ValueMember), r(m_ValueMember), r.Row)
-                Me.Items.Add(item)
-            Next
-            Me.EndUpdate()
-        End Sub
-
-        Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
-            MyBase.OnMouseClick(e)
-            If CheckOnClick Then
-                Dim item As ListViewItem = Me.GetItemAt(e.X, e.Y)
-                If item IsNot Nothing AndAlso e.X > item.Bounds.Left + 16 Then item.Checked = Not item.Checked
-            End If
         End Sub
 
     End Class

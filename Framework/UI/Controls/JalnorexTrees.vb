@@ -67,6 +67,17 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             End Get
         End Property
 
+        ''' <summary>このページを表示している画面(TreeInputBase2)</summary>
+        <Browsable(False)>
+        Public ReadOnly Property TreeBase As TreeInputBase2
+            Get
+                Return InputForm
+            End Get
+        End Property
+
+        ''' <summary>ページ選択の通知を受けるページか(設定値として保持します)</summary>
+        Public Property RaisePageSelect As Boolean
+
         ''' <summary>最後のページか</summary>
         Protected ReadOnly Property IsLastPage As Boolean
             Get
@@ -94,6 +105,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Protected Friend WithEvents pnlBaseFixedArea As JalnorexPanel
         Protected Friend WithEvents treBase As JalnorexTree
         Protected Friend WithEvents chkBaseMoveItem As JalnorexCheckEditor
+        Protected Friend WithEvents JalnorexGroupBox1 As JalnorexGroupBox
 
         Private ReadOnly m_PageNames As New Dictionary(Of String, String)()
         Private ReadOnly m_Pages As New Dictionary(Of String, TreePageBase2)()
@@ -107,6 +119,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             pnlBaseFixedArea = New JalnorexPanel() With {.Name = "pnlBaseFixedArea", .Dock = DockStyle.Fill}
             treBase = New JalnorexTree() With {.Name = "treBase", .Dock = DockStyle.Fill, .HideSelection = False}
             chkBaseMoveItem = New JalnorexCheckEditor() With {.Name = "chkBaseMoveItem", .Dock = DockStyle.Bottom, .Text = "確認で次の項目へ移動", .Checked = True}
+            JalnorexGroupBox1 = New JalnorexGroupBox() With {.Name = "JalnorexGroupBox1"}
             uclBaseFunction.F12KeyText = "終了"
             pnlBaseTree.Controls.Add(treBase)
             pnlBaseTree.Controls.Add(chkBaseMoveItem)

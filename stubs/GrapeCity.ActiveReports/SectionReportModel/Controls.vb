@@ -71,6 +71,8 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
         Public Property ShrinkToFit As Boolean
         Public Property LineSpacing As Single
         Public Property HyperLink As String
+        ''' <summary>The report's base class spreads the text over the width when this is set.</summary>
+        Public Property JustifyFull As Boolean
 
         ''' <summary>CSS-like text: "font-size: 9pt; text-align: right; font-family: ...".</summary>
         Public Property Style As String

@@ -65,6 +65,20 @@ Namespace GrapeCity.Win.Input
         Public Property Title As String
         Public Property Text As String
         Public Property Icon As IconType
+        ''' <summary>the balloon's title (the same as Title)</summary>
+        Public Property Caption As String
+            Get
+                Return Title
+            End Get
+            Set(value As String)
+                Title = value
+            End Set
+        End Property
+        Public Property CaptionForeColor As Color
+        Public Property TextForeColor As Color
+        Public Property TextFont As Font = Control.DefaultFont
+        ''' <summary>milliseconds the balloon stays (0: the tip's own AutoPopDelay)</summary>
+        Public Property Span As Integer
     End Class
 
     ''' <summary>Balloon tip shown beside a control (a Windows Forms ToolTip in balloon style).</summary>
@@ -93,6 +107,15 @@ Namespace GrapeCity.Win.Input
         Public Sub Show(ByVal control As Control)
             Dim info As BalloonTipInfo = GetBalloonTipInfo(control)
             Show(control, info.Title, info.Text)
+        End Sub
+
+        Public Sub Show(ByVal control As Control, ByVal info As BalloonTipInfo)
+            If info Is Nothing Then Show(control) : Return
+            m_Infos(control) = info
+            Dim delay As Integer = AutoPopDelay
+            If info.Span > 0 Then AutoPopDelay = info.Span
+            Show(control, info.Title, info.Text)
+            AutoPopDelay = delay
         End Sub
 
         Public Sub Show(ByVal control As Control, ByVal title As String, ByVal text As String)

@@ -46,6 +46,8 @@ Namespace GrapeCity.Win.Input
         MoveNextCell
         [Next]
         Previous
+        KeyDown
+        KeyUp
     End Enum
 
     Public Enum TargetMember
@@ -127,6 +129,37 @@ Namespace GrapeCity.Win.Input
         ResetAll
         UndoAllOrClear
         [Default]
+        AllText
+        Blank
+        CellClear
+        Clear
+        ClearAll
+        ClearContent
+        ClearInput
+        ClearText
+        ClearValue
+        DBNull
+        DBNullValue
+        DisplayText
+        EditingAndInvalidText
+        Empty
+        EmptyString
+        EmptyText
+        FixMinValue
+        Minimum
+        NullAndDeactivateDefault
+        NullValue
+        NullWhenEmpty
+        ReplaceZeroWithNull
+        ResetText
+        ResetValue
+        RevertValueOnEscKey
+        SetDefaultValue
+        Text
+        UndoAll
+        Value
+        ValueAsNull
+        ValueNull
     End Enum
 
     Public Enum ValueSign
@@ -154,12 +187,15 @@ Namespace GrapeCity.Win.Input
         Flat
         Standard
         CodeAndName
+        SingleColumn
+        DropDownList
     End Enum
 
     Public Enum TextBoxStyle
         [Default] = 0
         Flat
         Standard
+        FlatNoBorder
     End Enum
 
     Public Enum ScrollBarMode
@@ -470,7 +506,28 @@ Namespace GrapeCity.Win.Input
         Public Property Enabled As Boolean = True
         Public Property Tag As Object
         Public Property Visible As Boolean = True
+
+        ''' <summary>the List box holding this item: its check state is then the box's own</summary>
+        Friend Owner As List
+        Private m_Checked As Boolean
+
         Public Property Checked As Boolean
+            Get
+                If Owner IsNot Nothing Then
+                    Dim i As Integer = Owner.Items.IndexOf(Me)
+                    If i >= 0 Then Return Owner.GetItemChecked(i)
+                End If
+                Return m_Checked
+            End Get
+            Set(value As Boolean)
+                m_Checked = value
+                If Owner IsNot Nothing Then
+                    Dim i As Integer = Owner.Items.IndexOf(Me)
+                    If i >= 0 Then Owner.SetItemChecked(i, value)
+                End If
+            End Set
+        End Property
+
         Public Overrides Function ToString() As String
             Return If(Text, "")
         End Function

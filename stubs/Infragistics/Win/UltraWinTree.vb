@@ -30,6 +30,68 @@ Namespace Infragistics.Win.UltraWinTree
         Inherits Override
     End Class
 
+    ''' <summary>
+    ''' Nodes of a tree or of a node: Add(key, text) makes an UltraTreeNode, and the items are read as
+    ''' UltraTreeNode. It converts to the Windows Forms TreeNodeCollection it wraps.
+    ''' </summary>
+    Public Class TreeNodesCollection
+        Implements System.Collections.IEnumerable
+
+        Private ReadOnly m_Nodes As System.Windows.Forms.TreeNodeCollection
+
+        Friend Sub New(ByVal nodes As System.Windows.Forms.TreeNodeCollection)
+            m_Nodes = nodes
+        End Sub
+
+        Public ReadOnly Property Count As Integer
+            Get
+                Return m_Nodes.Count
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As UltraTreeNode
+            Get
+                Return TryCast(m_Nodes(index), UltraTreeNode)
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(ByVal key As String) As UltraTreeNode
+            Get
+                Return TryCast(m_Nodes(key), UltraTreeNode)
+            End Get
+        End Property
+
+        Public Function Add(ByVal key As String, ByVal text As String) As UltraTreeNode
+            Dim node As New UltraTreeNode(key, text)
+            m_Nodes.Add(node)
+            Return node
+        End Function
+
+        Public Function Add(ByVal node As System.Windows.Forms.TreeNode) As Integer
+            Return m_Nodes.Add(node)
+        End Function
+
+        Public Sub AddRange(ByVal nodes As System.Windows.Forms.TreeNode())
+            m_Nodes.AddRange(nodes)
+        End Sub
+
+        Public Sub Remove(ByVal node As System.Windows.Forms.TreeNode)
+            m_Nodes.Remove(node)
+        End Sub
+
+        Public Sub Clear()
+            m_Nodes.Clear()
+        End Sub
+
+        Public Function GetEnumerator() As System.Collections.IEnumerator Implements System.Collections.IEnumerable.GetEnumerator
+            Return m_Nodes.GetEnumerator()
+        End Function
+
+        Public Shared Widening Operator CType(ByVal nodes As TreeNodesCollection) As System.Windows.Forms.TreeNodeCollection
+            Return If(nodes Is Nothing, Nothing, nodes.m_Nodes)
+        End Operator
+    End Class
+
     ''' <summary>Tree node with a key (its Name).</summary>
     Public Class UltraTreeNode
         Inherits System.Windows.Forms.TreeNode
@@ -39,6 +101,11 @@ Namespace Infragistics.Win.UltraWinTree
             MyBase.New(text)
             Me.Name = key
         End Sub
+        Public Shadows ReadOnly Property Nodes As TreeNodesCollection
+            Get
+                Return New TreeNodesCollection(MyBase.Nodes)
+            End Get
+        End Property
         Public Property Key As String
             Get
                 Return Me.Name
@@ -69,10 +136,10 @@ Namespace Infragistics.Win.UltraWinTree
     ''' <summary>Arguments of the event raised before a node is selected (Cancel keeps the old one).</summary>
     Public Class BeforeSelectEventArgs
         Inherits System.ComponentModel.CancelEventArgs
-        Public Sub New(ByVal newSelections As List(Of System.Windows.Forms.TreeNode))
+        Public Sub New(ByVal newSelections As List(Of UltraTreeNode))
             Me.NewSelections = newSelections
         End Sub
-        Public ReadOnly Property NewSelections As List(Of System.Windows.Forms.TreeNode)
+        Public ReadOnly Property NewSelections As List(Of UltraTreeNode)
     End Class
 
     ''' <summary>Tree view with keyed nodes, an active node and a cancellable BeforeSelect.</summary>
@@ -84,31 +151,38 @@ Namespace Infragistics.Win.UltraWinTree
 
         Public Property Override As New Override()
 
-        Public Property ActiveNode As System.Windows.Forms.TreeNode
+        ''' <summary>the tree's top nodes (added with a key as UltraTreeNode)</summary>
+        Public Shadows ReadOnly Property Nodes As TreeNodesCollection
             Get
-                Return Me.SelectedNode
+                Return New TreeNodesCollection(MyBase.Nodes)
             End Get
-            Set(value As System.Windows.Forms.TreeNode)
+        End Property
+
+        Public Property ActiveNode As UltraTreeNode
+            Get
+                Return TryCast(Me.SelectedNode, UltraTreeNode)
+            End Get
+            Set(value As UltraTreeNode)
                 Me.SelectedNode = value
             End Set
         End Property
 
-        Public ReadOnly Property SelectedNodes As List(Of System.Windows.Forms.TreeNode)
+        Public ReadOnly Property SelectedNodes As List(Of UltraTreeNode)
             Get
-                Dim l As New List(Of System.Windows.Forms.TreeNode)()
-                If Me.SelectedNode IsNot Nothing Then l.Add(Me.SelectedNode)
+                Dim l As New List(Of UltraTreeNode)()
+                If TypeOf Me.SelectedNode Is UltraTreeNode Then l.Add(DirectCast(Me.SelectedNode, UltraTreeNode))
                 Return l
             End Get
         End Property
 
         ''' <summary>Node with a key anywhere in the tree (Nothing if none)</summary>
-        Public Function GetNodeByKey(ByVal key As String) As System.Windows.Forms.TreeNode
-            Dim found As System.Windows.Forms.TreeNode() = Me.Nodes.Find(key, True)
-            Return If(found.Length > 0, found(0), Nothing)
+        Public Function GetNodeByKey(ByVal key As String) As UltraTreeNode
+            Dim found As System.Windows.Forms.TreeNode() = MyBase.Nodes.Find(key, True)
+            Return If(found.Length > 0, TryCast(found(0), UltraTreeNode), Nothing)
         End Function
 
         Protected Overrides Sub OnBeforeSelect(e As TreeViewCancelEventArgs)
-            Dim args As New BeforeSelectEventArgs(New List(Of System.Windows.Forms.TreeNode)({e.Node}))
+            Dim args As New BeforeSelectEventArgs(New List(Of UltraTreeNode)({TryCast(e.Node, UltraTreeNode)}))
             RaiseEvent BeforeSelect(Me, args)
             e.Cancel = args.Cancel
             MyBase.OnBeforeSelect(e)

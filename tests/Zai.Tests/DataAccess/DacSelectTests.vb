@@ -16,41 +16,15 @@ Public Class DacSelectTests
 
     ''' <summary>DAC methods known not to run yet, each with the reason ("Assembly Type.Method: reason").</summary>
     Private Shared ReadOnly KnownGaps As String() = {
-        "Zai.Fw.DataAccess VZaiShiwakeDenpyoInputBaseDac.SelectInfo: calls UF_FwkSplitText, SQL function not written yet",
-        "Zai.Fw.DataAccess VZaiShiwakeDenpyoInputDac.SelectInfo: calls UF_FwkSplitText, SQL function not written yet",
-        "Zai.Fw.DataAccess VZaiShiwakeDenpyoOutputBaseDac.SelectInfo: calls UF_FwkSplitText, SQL function not written yet",
-        "Zai.Fw.DataAccess VZaiShiwakeDenpyoOutputDac.SelectInfo: calls UF_FwkSplitText, SQL function not written yet",
-        "Zai.Fw.DataAccess ZaiBunsanControlDac.GetAbnormalEndUserByTsukisu: calls UF_ZaiFwGetTsukiInfo, SQL function not written yet",
-        "Zai.Fw.DataAccess ZaiTsukisuDac.SelectInfo: calls UF_ZaiFwGetTsukiInfo, SQL function not written yet",
-        "Zai.Fw.DataAccess ZaiTsukisuDac.SelectInfoEx: calls UF_ZaiFwGetTsukiInfoEx, SQL function not written yet",
         "Zai.Fw.DataAccess ZaiKamokuTaikeiDac.SelectGenponInfo: takes the table name from its caller; a plain empty one makes no statement",
         "Zai.Fw.DataAccess ZaiKessanshoChukiShoGenponDac.SelectInfo: its SQL names @ItemKbn but the method adds no such parameter (fails on SQL Server too)",
         "Zai.Fw2.DataAccess ZaiFw2BumonKamokuZandakaDac.SelectInfoFw2BumonHaifuCalc: calls UF_ZaiFw2GetBumonHaifuCalc, SQL function not written yet",
-        "Zai.Fw2.DataAccess ZaiFw2ProjectKamokuZandakaDac.SelectProjectKaishiZabdaka: calls UF_ZaiPjGetGokeiZandakaInfo, SQL function not written yet",
-        "Zai.Fw2.DataAccess ZaiFw2ShiwakeListInputControlDac.GetTsukibetsuMaxDenpyoNumber: calls UF_ZaiFwGetTsukiInfo, SQL function not written yet",
         "Zai.Fw2.DataAccess ZaiFw2VMotochoShiwakeDenpyoDac.SelectInfoFw2SearchMotocho: takes a WHERE condition from its caller; a plain empty one makes no statement",
-        "Zai.Fw2.DataAccess ZaiFw2ZandakaLogicDac.SelectInfoFw2KamokuZandaka: calls UF_ZaiFwGetKamokuZandakaInfo, SQL function not written yet",
-        "Zai.Fw2.DataAccess ZaiFw2ZandakaLogicDac.SelectInfoFw2HojoZandaka: calls UF_ZaiFwGetHojoZandakaInfo, SQL function not written yet",
-        "Zai.Fw2.DataAccess ZaiFw2ZandakaLogicDac.SelectInfoFw2KanjoAndHojoZandaka: calls UF_ZaiFw2GetKanjoAndHojoZandaka, SQL function not written yet",
-        "Zai.Fw2.DataAccess ZaiFw2ZandakaLogicDac.SelectInfoFw2GokeiKamokuZandaka: calls UF_ZaiFwGetGokeiKamokuZandakaInfo, SQL function not written yet",
-        "Zai.Fw2.DataAccess ZaiFw2ZandakaLogicDac.SelectInfoFw2GokeiKamokuZandakaEx: calls UF_ZaiFwGetGokeiKamokuZandakaInfoEx, SQL function not written yet",
-        "Zai.Fw2.DataAccess ZaiFw2ZandakaLogicDac.SelectInfoFw2KanjoZandakaAndKoteihi: calls UF_ZaiFw2GetKanjoZandakaAndKoteihi, SQL function not written yet",
-        "Zai.Pj.DataAccess ZaiPjHaifugakuResultDac.SelectKansetsuhiHaifusakiProjectInfo: calls UF_ZaiFwGetTsukiInfo, SQL function not written yet",
         "Zai.Pj.DataAccess ZaiPjYosanResultDac.SelectData: calls UF_ZaiPjGetYosanInfo, SQL function not written yet",
         "Zai.Pj.DataAccess ZaiPjYosanResultDac.SelectInfoPjYosanTotal: calls UF_ZaiPjGetYosanInfo, SQL function not written yet",
-        "Zai.Pj.DataAccess ZaiPjZandakaResultDac.SelectData: calls UF_ZaiPjGetGokeiZandakaInfo, SQL function not written yet",
         "Zai.Pj.DataAccess ZaiPjZandakaResultDac.SelectYosoZandakaData: calls UF_ZaiPjGetYosoZandakaData, SQL function not written yet",
         "Zai.Pj.DataAccess ZaiPjZandakaResultDac.SelectGokeiHaifuData: calls UF_ZaiPjGetGokeiHaifugakuInfo, SQL function not written yet",
-        "Zai.Cf.DataAccess ZaiCfCfChoseiKamokuInyoSetteiDac.SelectCfChoseiKamokuInyoKomoku: stand-in or schema gap: ambiguous column name: KamokuCodeChar",
-        "Zai.Fw2.DataAccess CmmFw2ZaiKomonsakiBumonInfoDac.SelectBumonForRengetsuOutput: stand-in or schema gap: Must declare the scalar variable '@kyotsuhiBumon'.",
-        "Zai.Fw2.DataAccess CmmFw2ZaiKomonsakiBumonInfoDac.SelectInfoFw2BumonOutputJoin: stand-in or schema gap: no such column: Kaisou",
-        "Zai.Fw2.DataAccess ZaiFw2KazeiKbnDac.SelectInfoHojoKazeiKbn: stand-in or schema gap: no such column: A.KariKashiKbn",
-        "Zai.Fw2.DataAccess ZaiFw2KazeiKbnDac.SelectInfoKazeiKbn: stand-in or schema gap: no such column: A.KariKashiKbn",
-        "Zai.Fw2.DataAccess ZaiFw2ShiwakeDenpyoDac.SelectFw2ShiwakeDenpyoJoinShikinGuriName: calls UP_ZaiFw2GetShiwakeDenpyoJoinShikinGuriName, stored procedure not written yet",
-        "Zai.Fw2.DataAccess ZaiFw2ShiwakeDenpyoDac.SelectInfoFw2VShiwakeDenpyoUmu: stand-in or schema gap: no such column: InputSortNumber",
-        "Zai.Fw2.DataAccess ZaiFw2ShiwakeDenpyoTempDac.GetMaxInputSortNumber: calls UF_ZaiFwGetTsukiInfo, SQL function not written yet",
         "Zai.Fw2.DataAccess ZaiTransferLogicDac.GetKamikiKazeiUriageKyuyoShiharai: calls UP_ZaiShKamikiKazeiUriageKyuyoShiharaiShukei, stored procedure not written yet",
-        "Zai.Fw2.DataAccess ZaiTransferLogicDac.SelectProjectGokeiZandakaData: calls UF_ZaiPjGetGokeiZandakaInfo, SQL function not written yet",
         "Zai.Sh.DataAccess ZaiShShohizeiCalcLogicDac.GetKamikiKazeiUriageKyuyoShiharai: calls UP_ZaiShKamikiKazeiUriageKyuyoShiharaiShukei, stored procedure not written yet",
         "Zai.Sh.DataAccess ZaiShShohizeiCalcLogicDac.GetKamokuShukeiMeisai: calls UF_ZaiShGetKamokuShukeihyo, SQL function not written yet",
         "Zai.Sh.DataAccess ZaiShShohizeiCalcLogicDac.GetShohizeiDenpyoShukei: calls UF_ZaiShGetDenpyoShukei, SQL function not written yet",
@@ -58,8 +32,7 @@ Public Class DacSelectTests
         "Zai.Sh.DataAccess ZaiShShohizeiCalcLogicDac.GetShohizeiDenpyoUchiwakeShukei: calls UF_ZaiShGetDenpyoUchiwake, SQL function not written yet",
         "Zai.Sh.DataAccess ZaiShShohizeiCalcLogicDac.GetShohizeiDenpyoUchiwakeShukeiBase: calls UF_ZaiShGetDenpyoUchiwakeBase, SQL function not written yet",
         "Zai.Sh.DataAccess ZaiShShohizeiCalcLogicDac.GetShohizeiErrCheck: calls UP_ZaiShGetShohizeiErrCheck, stored procedure not written yet",
-        "Zai.Sh.DataAccess ZaiShShohizeiCalcLogicDac.GetShohizeiKentoShukei: calls UP_ZaiShGetKentoShukei, stored procedure not written yet",
-        "Zai.Sp.DataAccess ZaiSpHonshitenResultDac.GetBranchUsedCodeExists: stand-in or schema gap: no such column: KashiKamokuCodeChar"
+        "Zai.Sh.DataAccess ZaiShShohizeiCalcLogicDac.GetShohizeiKentoShukei: calls UP_ZaiShGetKentoShukei, stored procedure not written yet"
     }
 
     Private Shared ReadOnly FromDate As New Date(2026, 4, 1)
@@ -125,7 +98,7 @@ Public Class DacSelectTests
             t Is GetType(Date) OrElse t Is GetType(UserContextData) OrElse (p.IsOptional AndAlso Not t.IsValueType)
     End Function
 
-    ''' <summary>The seeded office and client for ids, the seed's fiscal year for dates, else the type's plain value.</summary>
+    ''' <summary>The seeded office and client for ids, the seed's fiscal year for dates, department kind 1 (bumonKbn 1 or 2 is all a DAC takes), else the type's plain value.</summary>
     Private Shared Function ArgumentFor(ByVal p As ParameterInfo, ByVal con As SqlConnection) As Object
         Dim t As Type = If(p.ParameterType.IsByRef, p.ParameterType.GetElementType(), p.ParameterType)
         t = If(Nullable.GetUnderlyingType(t), t)
@@ -137,7 +110,8 @@ Public Class DacSelectTests
         If t Is GetType(String) Then Return If(name.Equals("jimushoID", StringComparison.OrdinalIgnoreCase), "0001", String.Empty)
         If t Is GetType(Date) Then Return If(Text.RegularExpressions.Regex.IsMatch(name, "^to|To[A-Z]|End|Shuryo"), ToDate, FromDate)
         If t.IsPrimitive AndAlso t IsNot GetType(Boolean) AndAlso t IsNot GetType(Char) AndAlso
-                (name.Equals("naibuID", StringComparison.OrdinalIgnoreCase) OrElse name.Equals("komonsakiNaibuID", StringComparison.OrdinalIgnoreCase)) Then
+                (name.Equals("naibuID", StringComparison.OrdinalIgnoreCase) OrElse name.Equals("komonsakiNaibuID", StringComparison.OrdinalIgnoreCase) OrElse
+                 name.Equals("bumonKbn", StringComparison.OrdinalIgnoreCase)) Then
             Return Convert.ChangeType(1, t)
         End If
         Return Activator.CreateInstance(t)

@@ -1,0 +1,112 @@
+Imports Jalnorex.Ixvorio.Framework.Data
+
+Namespace Jalnorex.Ixvorio.Framework.Report.Engine
+
+    ''' <summary>
+    ''' Excel出力の帳票エンジン。編集クラスは xlsCreator のセルに直接書き、
+    ''' 罫線と色はこのエンジンを通して付ける。出力でブックを .xlsx に書く。
+    ''' </summary>
+    Public Class EngineExcel
+        Inherits EngineBase
+
+        Private m_XlsCreator As ExcelCreator.XlsCreator
+
+        ''' <summary>出力中のブック</summary>
+        Public ReadOnly Property xlsCreator As ExcelCreator.XlsCreator
+            Get
+                Return m_XlsCreator
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' ブックを開く（初回は新しいブックを作り、以降は同じブックに書く）
+        ''' </summary>
+        Public Overrides Sub FormOpen(ByVal formName As String, ByVal newPage As Boolean)
+            MyBase.FormOpen(formName, newPage)
+            If m_XlsCreator Is Nothing Then
+                m_XlsCreator = New ExcelCreator.XlsCreator()
+                m_XlsCreator.CreateBook(IO.Path.Combine(IO.Path.GetTempPath(), "ReportPrint", formName & "-" & DateTime.Now.ToString("yyyyMMdd-HHmmss-fff") & ".xlsx"), 1)
+                m_XlsCreator.SheetName = formName
+            End If
+        End Sub
+
+        ''' <summary>出力先のシートを選ぶ（なければ加える）</summary>
+        Public Overrides Sub Sheet(ByVal sheetName As String)
+            Dim no As Integer = FindSheet(sheetName)
+            If no < 0 Then
+                no = m_XlsCreator.AddSheet(sheetName)
+            End If
+            m_XlsCreator.SheetNo = no
+        End Sub
+
+        ''' <summary>シートを削除する</summary>
+        Public Overrides Sub SheetDelete(ByVal sheetName As String)
+            Dim no As Integer = FindSheet(sheetName)
+            If no >= 0 AndAlso m_XlsCreator.SheetCount > 1 Then
+                m_XlsCreator.DeleteSheet(no)
+            End If
+        End Sub
+
+        ''' <summary>セル（範囲）</summary>
+        Public Function Cell(ByVal address As String) As ExcelCreator.XlsCell
+            Return m_XlsCreator.Cell(address)
+        End Function
+
+        ''' <summary>
+        ''' 範囲に罫線を引く（このブックの書き出しは罫線を持たないので、範囲の確認のみ）
+        ''' </summary>
+        Public Sub LineSetting(ByVal address As String, ByVal position As FwkConst.LinePosition, ByVal style As FwkConst.xlLineStyle, ByVal color As Integer)
+            m_XlsCreator.Cell(address)
+        End Sub
+
+        ''' <summary>範囲の背景色（Excelの色番号）</summary>
+        Public Sub BackColorSetting(ByVal address As String, ByVal exColor As Integer)
+            If exColor < 0 Then
+                Return
+            End If
+            m_XlsCreator.Cell(address).Attr.BackColor = CType(exColor, ExcelCreator.xlColor)
+        End Sub
+
+        ''' <summary>範囲の文字色（Excelの色番号、このブックの書き出しは文字色を持たない）</summary>
+        Public Sub ForeColorSetting(ByVal address As String, ByVal exColor As Integer)
+            m_XlsCreator.Cell(address)
+        End Sub
+
+        ''' <summary>印刷時刻と著作権表示をヘッダに書く</summary>
+        Public Sub DrawInfo(ByVal timeStamp As String, ByVal align As FwkConst.ReportAlign, ByVal imagePath As String)
+            If Not String.IsNullOrEmpty(timeStamp) Then
+                AddItem("Info", align.ToString(), timeStamp)
+            End If
+        End Sub
+
+        ''' <summary>
+        ''' ブックを一時フォルダの .xlsx に書く（印刷・プレビューはページの内容をファイルに書く）
+        ''' </summary>
+        Public Overrides Function Output(ByVal kind As OutputSyurui, ByVal filePath As String) As String
+            If m_XlsCreator Is Nothing OrElse kind <> OutputSyurui.ExcelF Then
+                Return MyBase.Output(kind, filePath)
+            End If
+            FormClose()
+            IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(m_XlsCreator.FileName))
+            m_XlsCreator.CloseBook(True)
+            Return m_XlsCreator.FileName
+        End Function
+
+        Private Function FindSheet(ByVal sheetName As String) As Integer
+            Dim current As Integer = m_XlsCreator.SheetNo
+            Try
+                For i As Integer = 0 To m_XlsCreator.SheetCount - 1
+                    m_XlsCreator.SheetNo = i
+                    If String.Equals(m_XlsCreator.SheetName, sheetName, StringComparison.Ordinal) Then
+                        Return i
+                    End If
+                Next
+            Finally
+                m_XlsCreator.SheetNo = current
+            End Try
+            Return -1
+        End Function
+
+    End Class
+
+End Namespace

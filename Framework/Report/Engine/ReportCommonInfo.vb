@@ -1,0 +1,86 @@
+Namespace Jalnorex.Ixvorio.Framework.Report.Engine
+
+    ''' <summary>
+    ''' 出力種類
+    ''' </summary>
+    Public Enum OutputSyurui
+        ''' <summary>印刷</summary>
+        Print = 0
+        ''' <summary>プレビュー</summary>
+        Preview = 1
+        ''' <summary>PDF</summary>
+        Pdf = 2
+        ''' <summary>Excel</summary>
+        ExcelF = 3
+    End Enum
+
+    ''' <summary>
+    ''' 出力中の帳票に共通する情報（出力種類・カラー・進捗）
+    ''' </summary>
+    Public Class ReportCommonInfo
+
+        Private Shared ReadOnly m_Instance As New ReportCommonInfo()
+
+        Public Shared ReadOnly Property Instance As ReportCommonInfo
+            Get
+                Return m_Instance
+            End Get
+        End Property
+
+        ''' <summary>出力種類</summary>
+        Public Property OutputSyurui As OutputSyurui = OutputSyurui.Print
+        ''' <summary>カラーで出力する場合True</summary>
+        Public Property Color As Boolean
+        ''' <summary>進捗の現在値</summary>
+        Public Property ProgressCurrentValue As Integer
+        ''' <summary>進捗の最大値</summary>
+        Public Property ProgressMaxValue As Integer
+
+    End Class
+
+    ''' <summary>
+    ''' この端末のプリンタ設定
+    ''' </summary>
+    Public Class PrinterLocalSettings
+
+        Private Shared ReadOnly m_Instance As New PrinterLocalSettings()
+
+        Public Shared ReadOnly Property Instance As PrinterLocalSettings
+            Get
+                Return m_Instance
+            End Get
+        End Property
+
+        ''' <summary>既定のプリンタ名（プリンタのない端末では空）</summary>
+        Public ReadOnly Property DefaultPrinter As String
+            Get
+                Try
+                    Return New System.Drawing.Printing.PrinterSettings().PrinterName
+                Catch ex As Exception
+                    Return String.Empty
+                End Try
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' プリンタ名ごとの印刷設定（空は既定のプリンタ）
+        ''' </summary>
+        Public Function GetPrintSetting(ByVal printerName As String) As PrintSetting
+            Dim setting As New PrintSetting()
+            setting.PrinterName = If(String.IsNullOrEmpty(printerName), DefaultPrinter, printerName)
+            setting.Color = ReportCommonInfo.Instance.Color
+            Return setting
+        End Function
+
+    End Class
+
+    ''' <summary>
+    ''' 1台のプリンタの印刷設定
+    ''' </summary>
+    Public Class PrintSetting
+        Public Property PrinterName As String = String.Empty
+        ''' <summary>カラー印刷する場合True</summary>
+        Public Property Color As Boolean
+    End Class
+
+End Namespace
