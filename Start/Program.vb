@@ -35,6 +35,8 @@ Public Module Program
         context.Komonsaki.Name = komonsaki.KomonsakiName
         context.Komonsaki.FromJigyoNendo = CDate(komonsaki.FromJigyoNendo)
         context.Komonsaki.ToJigyoNendo = CDate(komonsaki.ToJigyoNendo)
+        context.Komonsaki.ShimebiMonth = komonsaki.ShimebiMonth
+        context.Komonsaki.ShimebiDay = komonsaki.ShimebiDay
 
         Dim menu As New frmZaiFwMenu()
         menu.UserContext = context

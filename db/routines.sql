@@ -235,7 +235,7 @@ RETURN (
            A.Sign * (A.Kari13 - A.Kashi13) AS HasseiGaku13,
            A.KishuZandaka + A.Sign * (A.Kari1 - A.Kashi1 + A.Kari2 - A.Kashi2 + A.Kari3 - A.Kashi3 + A.Kari4 - A.Kashi4 + A.Kari5 - A.Kashi5 + A.Kari6 - A.Kashi6 + A.Kari7 - A.Kashi7 + A.Kari8 - A.Kashi8 + A.Kari9 - A.Kashi9 + A.Kari10 - A.Kashi10 + A.Kari11 - A.Kashi11 + A.Kari12 - A.Kashi12 + A.Kari13 - A.Kashi13) AS Zandaka13
       FROM (SELECT K.KamokuNaibuID,
-                   0 AS HojoNaibuID,
+                   CAST(NULL AS int) AS HojoNaibuID,
                    K.KamokuCode,
                    K.KamokuCodeChar,
                    CAST(NULL AS nvarchar(20)) AS HojoCode,
@@ -989,7 +989,7 @@ RETURN (
 )
 GO
 
--- UF_ZaiFw2GetKanjoAndHojoZandaka: the account rows of UF_ZaiFwGetKamokuZandakaInfo (HojoNaibuID 0, no HojoCode) and the
+-- UF_ZaiFw2GetKanjoAndHojoZandaka: the account rows of UF_ZaiFwGetKamokuZandakaInfo (no HojoNaibuID, no HojoCode) and the
 -- sub-account rows of UF_ZaiFwGetHojoZandakaInfo together. @KakuchoKbn is taken and not used.
 CREATE FUNCTION UF_ZaiFw2GetKanjoAndHojoZandaka (@JimushoID nvarchar(20), @NaibuID int, @KiKbn int, @KakuchoKbn nvarchar(2))
 RETURNS TABLE

@@ -2503,6 +2503,7 @@ CREATE TABLE [M_ZaiFintechYosoReverseConvertReceipt] (
     [JimushoID] nvarchar(20) NULL,
     [NaibuID] int NULL,
     [ReceiptYoso] nvarchar(100) NULL,
+    [YosoKbn] nvarchar(20) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -3820,9 +3821,9 @@ CREATE TABLE [M_ZaiOutputMargin] (
     [NaibuID] int NULL,
     [ClassName] nvarchar(100) NULL,
     [TrademarkKbn] nvarchar(2) NULL,
-    [TrademarkOutputKbn] nvarchar(2) NULL,
+    [TrademarkOutputKbn] bit NULL,
     [TrademarkPosKbn] nvarchar(2) NULL,
-    [TimeStampOutputKbn] nvarchar(2) NULL,
+    [TimeStampOutputKbn] bit NULL,
     [TimeStampPosKbn] nvarchar(2) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
@@ -4090,6 +4091,7 @@ CREATE TABLE [M_ZaiPrintYoyaku] (
     [NumberOfCopy12] nvarchar(100) NULL,
     [NumberOfCopy13] nvarchar(100) NULL,
     [OutputStyleUIClassName] nvarchar(100) NULL,
+    [OutputStyleTreeNodeName] nvarchar(100) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -4896,7 +4898,7 @@ CREATE TABLE [T_ZaiFusenTemp] (
     [FusenTitle] nvarchar(100) NULL,
     [FusenText] nvarchar(100) NULL,
     [SerialNumber] int NULL,
-    [FusenColorKbn] nvarchar(2) NULL,
+    [FusenColorKbn] int NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -5279,3 +5281,15 @@ CREATE TABLE [V_ZaiShiwakeJishoMeisai] (
     [NaibuTorihikiKbn] bit NULL,
     [InputStyleKbn] nvarchar(2) NULL
 );
+
+-- T_ShzKentoInfo: columns from the SQL of ZaiShKentouInputDac.vb (066)
+CREATE TABLE [T_ShzKentoInfo] (
+    [JimushoID] nvarchar(20) NOT NULL,
+    [NaibuID] int NOT NULL,
+    [HanteiTantosha] nvarchar(100) NULL,
+    [YohiKbn] bit NULL,
+    [LastUpdateUserID] nvarchar(20) NULL,
+    [LastUpdateTime] datetime NULL,
+    PRIMARY KEY ([JimushoID], [NaibuID])
+);
+

@@ -168,7 +168,7 @@ Partial Public Class frmZaiKsHikakuRiekikinShobun
     ''' Amount rows are keyed by item ID and period division within the loaded office and client
     ''' data. Unless exactly one row matches, the getter returns DBNull.
     ''' </summary>
-    Private Default Property KingakuValue(Column As RiekiKomokuName, kikbn As Integer) As Object
+    Friend Default Property KingakuValue(Column As RiekiKomokuName, kikbn As Integer) As Object
         Get
             Dim rows = GetRiekikinShobunRow(Column, kikbn)
             If rows.Length = 1 Then Return rows(0).NKingaku

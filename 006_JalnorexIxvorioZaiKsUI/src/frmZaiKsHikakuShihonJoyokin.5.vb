@@ -330,7 +330,7 @@ ByVal usercontext As UserContextData, ByVal kikbn As Integer)
     ''' Default property, so Me(komoku) reads or writes an item name; names are keyed by item only
     ''' and shared by both periods.
     ''' </summary>
-    Default Private Property NameValue(ByVal komoku As Data.ZaiKsConst.RiekiKomokuName)
+    Default Friend Property NameValue(ByVal komoku As Data.ZaiKsConst.RiekiKomokuName)
         Get
             Dim rows() As ZaiKessanshoRiekikinShobunNameData.M_ZaiKessanshoRiekikinShobunNameRow = _
             GetRiekikinShobunNameRow(komoku)

@@ -1550,7 +1550,7 @@ Public Class frmZaiKsInput
     ''' </summary>
     ''' <value></value>
     ''' <remarks></remarks>
-    Default Private ReadOnly Property NameValue(ByVal Column As RiekiKomokuName) As Object
+    Default Friend ReadOnly Property NameValue(ByVal Column As RiekiKomokuName) As Object
         Get
             ' The comparison caption is returned when FormKbn is 1; no matching row, or
             ' several, gives an empty string.

@@ -29,7 +29,7 @@ Partial Public Class frmZaiKsShihonJoyokin
 #Region "利益金処分計算書の名称表示"
 
     ''' <summary>利益金処分計算書(表示時の名称)</summary>
-    Default Private Property NameValue(ByVal komoku As ZaiKsConst.RiekiKomokuName) As Object
+    Default Friend Property NameValue(ByVal komoku As ZaiKsConst.RiekiKomokuName) As Object
         Get
             ' Returns the name only when exactly one row has this item's ID. No row, or several
             ' rows, gives String.Empty.

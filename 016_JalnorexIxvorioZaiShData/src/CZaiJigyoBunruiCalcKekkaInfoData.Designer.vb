@@ -795,7 +795,7 @@ Partial Public Class CZaiJigyoBunruiCalcKekkaInfoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiJigyoBunruiCalcKekkaInfoRow(ByVal Sanshutsu20 As String, ByVal Sanshutsu21 As Decimal, ByVal Sanshutsu22 As Decimal, ByVal Sanshutsu23 As Decimal, ByVal Sanshutsu24 As Decimal, ByVal Sanshutsu25 As Decimal, ByVal Sanshutsu26 As Decimal, ByVal Sanshutsu27 As Decimal, ByVal Sanshutsu28 As Decimal, ByVal Sanshutsu29 As Decimal, ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal ZeiritsuKbn As String, ByVal SonotaKazeiUriage As Decimal, ByVal SonotaShohizei As Decimal, ByVal KazeiHyojunShohizei As Decimal, ByVal KazeiUriage5 As Decimal, ByVal Shohizei5 As Decimal, ByVal KazeiUriage4 As Decimal, ByVal Shohizei4 As Decimal, ByVal KazeiUriage3 As Decimal, ByVal Shohizei3 As Decimal, ByVal KazeiUriage2 As Decimal, ByVal Shohizei2 As Decimal, ByVal KazeiUriage1 As Decimal, ByVal Shohizei1 As Decimal, ByVal GokeiKazeiUriage As Decimal, ByVal UriageRate1 As Decimal, ByVal UriageRate2 As Decimal, ByVal UriageRate3 As Decimal, ByVal UriageRate4 As Decimal, ByVal UriageRate5 As Decimal, ByVal GokeiUriageRate As Decimal, ByVal GokeiShouhizei As Decimal, ByVal KasidaoreKaishuShohizei As Decimal, ByVal UriageTaikaHenkan As Decimal, ByVal KojoTaishouShiireZeigakuShohizei As Decimal, ByVal GensokuKeisanZeigaku As Decimal, ByVal TekiyoMinashiShiireRate As String, ByVal Sanshutsu19 As String, ByVal Jigyo2 As String, ByVal KojoShohizei As Decimal, ByVal TekiyoKojoTaishoShiireZeigaku As Decimal, ByVal TekiyoKojoTaishoShiireZeigakuKbn As String, ByVal Jigyo1 As String) As C_ZaiJigyoBunruiCalcKekkaInfoRow
+        Public Overloads Function AddC_ZaiJigyoBunruiCalcKekkaInfoRow(ByVal Sanshutsu20 As Decimal, ByVal Sanshutsu21 As Decimal, ByVal Sanshutsu22 As Decimal, ByVal Sanshutsu23 As Decimal, ByVal Sanshutsu24 As Decimal, ByVal Sanshutsu25 As Decimal, ByVal Sanshutsu26 As Decimal, ByVal Sanshutsu27 As Decimal, ByVal Sanshutsu28 As Decimal, ByVal Sanshutsu29 As Decimal, ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal ZeiritsuKbn As String, ByVal SonotaKazeiUriage As Decimal, ByVal SonotaShohizei As Decimal, ByVal KazeiHyojunShohizei As Decimal, ByVal KazeiUriage5 As Decimal, ByVal Shohizei5 As Decimal, ByVal KazeiUriage4 As Decimal, ByVal Shohizei4 As Decimal, ByVal KazeiUriage3 As Decimal, ByVal Shohizei3 As Decimal, ByVal KazeiUriage2 As Decimal, ByVal Shohizei2 As Decimal, ByVal KazeiUriage1 As Decimal, ByVal Shohizei1 As Decimal, ByVal GokeiKazeiUriage As Decimal, ByVal UriageRate1 As Decimal, ByVal UriageRate2 As Decimal, ByVal UriageRate3 As Decimal, ByVal UriageRate4 As Decimal, ByVal UriageRate5 As Decimal, ByVal GokeiUriageRate As Decimal, ByVal GokeiShouhizei As Decimal, ByVal KasidaoreKaishuShohizei As Decimal, ByVal UriageTaikaHenkan As Decimal, ByVal KojoTaishouShiireZeigakuShohizei As Decimal, ByVal GensokuKeisanZeigaku As Decimal, ByVal TekiyoMinashiShiireRate As String, ByVal Sanshutsu19 As Decimal, ByVal Jigyo2 As String, ByVal KojoShohizei As Decimal, ByVal TekiyoKojoTaishoShiireZeigaku As Decimal, ByVal TekiyoKojoTaishoShiireZeigakuKbn As String, ByVal Jigyo1 As String) As C_ZaiJigyoBunruiCalcKekkaInfoRow
             Dim rowC_ZaiJigyoBunruiCalcKekkaInfoRow As C_ZaiJigyoBunruiCalcKekkaInfoRow = CType(Me.NewRow,C_ZaiJigyoBunruiCalcKekkaInfoRow)
             Dim columnValuesArray() As Object = New Object() {Sanshutsu20, Sanshutsu21, Sanshutsu22, Sanshutsu23, Sanshutsu24, Sanshutsu25, Sanshutsu26, Sanshutsu27, Sanshutsu28, Sanshutsu29, JimushoID, NaibuID, ZeiritsuKbn, SonotaKazeiUriage, SonotaShohizei, KazeiHyojunShohizei, KazeiUriage5, Shohizei5, KazeiUriage4, Shohizei4, KazeiUriage3, Shohizei3, KazeiUriage2, Shohizei2, KazeiUriage1, Shohizei1, GokeiKazeiUriage, UriageRate1, UriageRate2, UriageRate3, UriageRate4, UriageRate5, GokeiUriageRate, GokeiShouhizei, KasidaoreKaishuShohizei, UriageTaikaHenkan, KojoTaishouShiireZeigakuShohizei, GensokuKeisanZeigaku, TekiyoMinashiShiireRate, Sanshutsu19, Jigyo2, KojoShohizei, TekiyoKojoTaishoShiireZeigaku, TekiyoKojoTaishoShiireZeigakuKbn, Jigyo1}
             rowC_ZaiJigyoBunruiCalcKekkaInfoRow.ItemArray = columnValuesArray
@@ -876,7 +876,7 @@ Partial Public Class CZaiJigyoBunruiCalcKekkaInfoData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnSanshutsu20 = New Global.System.Data.DataColumn("Sanshutsu20", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSanshutsu20 = New Global.System.Data.DataColumn("Sanshutsu20", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSanshutsu20)
             Me.columnSanshutsu21 = New Global.System.Data.DataColumn("Sanshutsu21", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSanshutsu21)
@@ -954,7 +954,7 @@ Partial Public Class CZaiJigyoBunruiCalcKekkaInfoData
             MyBase.Columns.Add(Me.columnGensokuKeisanZeigaku)
             Me.columnTekiyoMinashiShiireRate = New Global.System.Data.DataColumn("TekiyoMinashiShiireRate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTekiyoMinashiShiireRate)
-            Me.columnSanshutsu19 = New Global.System.Data.DataColumn("Sanshutsu19", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSanshutsu19 = New Global.System.Data.DataColumn("Sanshutsu19", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSanshutsu19)
             Me.columnJigyo2 = New Global.System.Data.DataColumn("Jigyo2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnJigyo2)
@@ -1121,10 +1121,10 @@ Partial Public Class CZaiJigyoBunruiCalcKekkaInfoData
             End Set
         End Property
         
-        Public Property Sanshutsu20() As String
+        Public Property Sanshutsu20() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiJigyoBunruiCalcKekkaInfo.Sanshutsu20Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiJigyoBunruiCalcKekkaInfo.Sanshutsu20Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiJigyoBunruiCalcKekkaInfo' にある列 'Sanshutsu20' の値は DBNull です。", e)
                 End Try
@@ -2045,10 +2045,10 @@ Partial Public Class CZaiJigyoBunruiCalcKekkaInfoData
             End Set
         End Property
         
-        Public Property Sanshutsu19() As String
+        Public Property Sanshutsu19() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiJigyoBunruiCalcKekkaInfo.Sanshutsu19Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiJigyoBunruiCalcKekkaInfo.Sanshutsu19Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiJigyoBunruiCalcKekkaInfo' にある列 'Sanshutsu19' の値は DBNull です。", e)
                 End Try

@@ -281,6 +281,12 @@ Partial Public Class CZaiOutputiKamokuData
         
         Private columnKazeiKbn As Global.System.Data.DataColumn
         
+        Private columnKamokuCode As Global.System.Data.DataColumn
+        
+        Private columnKamokuCodeChar As Global.System.Data.DataColumn
+        
+        Private columnHyojiName As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -349,6 +355,30 @@ Partial Public Class CZaiOutputiKamokuData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KamokuCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKamokuCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KamokuCodeCharColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKamokuCodeChar
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HyojiNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHyojiName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -385,9 +415,9 @@ Partial Public Class CZaiOutputiKamokuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiOutputiKamokuRow(ByVal KamokuNaibuID As Integer, ByVal KamokuKazeiName As String, ByVal KariKashiKbn As String, ByVal KazeiKbn As Integer) As C_ZaiOutputiKamokuRow
+        Public Overloads Function AddC_ZaiOutputiKamokuRow(ByVal KamokuNaibuID As Integer, ByVal KamokuKazeiName As String, ByVal KariKashiKbn As String, ByVal KazeiKbn As Integer, ByVal KamokuCode As Integer, ByVal KamokuCodeChar As String, ByVal HyojiName As String) As C_ZaiOutputiKamokuRow
             Dim rowC_ZaiOutputiKamokuRow As C_ZaiOutputiKamokuRow = CType(Me.NewRow,C_ZaiOutputiKamokuRow)
-            Dim columnValuesArray() As Object = New Object() {KamokuNaibuID, KamokuKazeiName, KariKashiKbn, KazeiKbn}
+            Dim columnValuesArray() As Object = New Object() {KamokuNaibuID, KamokuKazeiName, KariKashiKbn, KazeiKbn, KamokuCode, KamokuCodeChar, HyojiName}
             rowC_ZaiOutputiKamokuRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowC_ZaiOutputiKamokuRow)
             Return rowC_ZaiOutputiKamokuRow
@@ -414,6 +444,9 @@ Partial Public Class CZaiOutputiKamokuData
             Me.columnKamokuKazeiName = MyBase.Columns("KamokuKazeiName")
             Me.columnKariKashiKbn = MyBase.Columns("KariKashiKbn")
             Me.columnKazeiKbn = MyBase.Columns("KazeiKbn")
+            Me.columnKamokuCode = MyBase.Columns("KamokuCode")
+            Me.columnKamokuCodeChar = MyBase.Columns("KamokuCodeChar")
+            Me.columnHyojiName = MyBase.Columns("HyojiName")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -427,6 +460,12 @@ Partial Public Class CZaiOutputiKamokuData
             MyBase.Columns.Add(Me.columnKariKashiKbn)
             Me.columnKazeiKbn = New Global.System.Data.DataColumn("KazeiKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKazeiKbn)
+            Me.columnKamokuCode = New Global.System.Data.DataColumn("KamokuCode", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKamokuCode)
+            Me.columnKamokuCodeChar = New Global.System.Data.DataColumn("KamokuCodeChar", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKamokuCodeChar)
+            Me.columnHyojiName = New Global.System.Data.DataColumn("HyojiName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHyojiName)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -665,6 +704,78 @@ Partial Public Class CZaiOutputiKamokuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKamokuCode() As Object
+            Get
+                Return Me(Me.tableC_ZaiOutputiKamoku.KamokuCodeColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiOutputiKamoku.KamokuCodeColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KamokuCode() As Integer
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiOutputiKamoku.KamokuCodeColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiOutputiKamoku' にある列 'KamokuCode' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiOutputiKamoku.KamokuCodeColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKamokuCodeChar() As Object
+            Get
+                Return Me(Me.tableC_ZaiOutputiKamoku.KamokuCodeCharColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiOutputiKamoku.KamokuCodeCharColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KamokuCodeChar() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiOutputiKamoku.KamokuCodeCharColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiOutputiKamoku' にある列 'KamokuCodeChar' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiOutputiKamoku.KamokuCodeCharColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHyojiName() As Object
+            Get
+                Return Me(Me.tableC_ZaiOutputiKamoku.HyojiNameColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiOutputiKamoku.HyojiNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HyojiName() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiOutputiKamoku.HyojiNameColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiOutputiKamoku' にある列 'HyojiName' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiOutputiKamoku.HyojiNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsKamokuNaibuIDNull() As Boolean
             Return Me.IsNull(Me.tableC_ZaiOutputiKamoku.KamokuNaibuIDColumn.ColumnName)
         End Function
@@ -709,6 +820,42 @@ Partial Public Class CZaiOutputiKamokuData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetKazeiKbnNull()
             Me(Me.tableC_ZaiOutputiKamoku.KazeiKbnColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKamokuCodeNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiOutputiKamoku.KamokuCodeColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKamokuCodeNull()
+            Me(Me.tableC_ZaiOutputiKamoku.KamokuCodeColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKamokuCodeCharNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiOutputiKamoku.KamokuCodeCharColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKamokuCodeCharNull()
+            Me(Me.tableC_ZaiOutputiKamoku.KamokuCodeCharColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHyojiNameNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiOutputiKamoku.HyojiNameColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHyojiNameNull()
+            Me(Me.tableC_ZaiOutputiKamoku.HyojiNameColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

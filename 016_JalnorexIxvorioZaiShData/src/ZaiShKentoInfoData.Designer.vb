@@ -283,6 +283,8 @@ Partial Public Class ZaiShKentoInfoData
         
         Private columnLastUpdateUserID As Global.System.Data.DataColumn
         
+        Private columnLastUpdateTime As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -359,6 +361,14 @@ Partial Public Class ZaiShKentoInfoData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LastUpdateTimeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLastUpdateTime
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -395,12 +405,18 @@ Partial Public Class ZaiShKentoInfoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddT_ShzKentoInfoRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal HanteiTantosha As String, ByVal YohiKbn As String, ByVal LastUpdateUserID As String) As T_ShzKentoInfoRow
+        Public Overloads Function AddT_ShzKentoInfoRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal HanteiTantosha As String, ByVal YohiKbn As Boolean, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As T_ShzKentoInfoRow
             Dim rowT_ShzKentoInfoRow As T_ShzKentoInfoRow = CType(Me.NewRow,T_ShzKentoInfoRow)
-            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, HanteiTantosha, YohiKbn, LastUpdateUserID}
+            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, HanteiTantosha, YohiKbn, LastUpdateUserID, LastUpdateTime}
             rowT_ShzKentoInfoRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowT_ShzKentoInfoRow)
             Return rowT_ShzKentoInfoRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByJimushoIDNaibuID(ByVal JimushoID As String, ByVal NaibuID As Integer) As T_ShzKentoInfoRow
+            Return CType(Me.Rows.Find(New Object() {JimushoID, NaibuID}),T_ShzKentoInfoRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -425,6 +441,7 @@ Partial Public Class ZaiShKentoInfoData
             Me.columnHanteiTantosha = MyBase.Columns("HanteiTantosha")
             Me.columnYohiKbn = MyBase.Columns("YohiKbn")
             Me.columnLastUpdateUserID = MyBase.Columns("LastUpdateUserID")
+            Me.columnLastUpdateTime = MyBase.Columns("LastUpdateTime")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -436,10 +453,15 @@ Partial Public Class ZaiShKentoInfoData
             MyBase.Columns.Add(Me.columnNaibuID)
             Me.columnHanteiTantosha = New Global.System.Data.DataColumn("HanteiTantosha", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHanteiTantosha)
-            Me.columnYohiKbn = New Global.System.Data.DataColumn("YohiKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnYohiKbn = New Global.System.Data.DataColumn("YohiKbn", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnYohiKbn)
             Me.columnLastUpdateUserID = New Global.System.Data.DataColumn("LastUpdateUserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLastUpdateUserID)
+            Me.columnLastUpdateTime = New Global.System.Data.DataColumn("LastUpdateTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLastUpdateTime)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnJimushoID, Me.columnNaibuID}, true))
+            Me.columnJimushoID.AllowDBNull = false
+            Me.columnNaibuID.AllowDBNull = false
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -593,11 +615,7 @@ Partial Public Class ZaiShKentoInfoData
         
         Public Property JimushoID() As String
             Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableT_ShzKentoInfo.JimushoIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_ShzKentoInfo' にある列 'JimushoID' の値は DBNull です。", e)
-                End Try
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableT_ShzKentoInfo.JimushoIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableT_ShzKentoInfo.JimushoIDColumn.ColumnName) = value
@@ -617,11 +635,7 @@ Partial Public Class ZaiShKentoInfoData
         
         Public Property NaibuID() As Integer
             Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableT_ShzKentoInfo.NaibuIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_ShzKentoInfo' にある列 'NaibuID' の値は DBNull です。", e)
-                End Try
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableT_ShzKentoInfo.NaibuIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableT_ShzKentoInfo.NaibuIDColumn.ColumnName) = value
@@ -663,10 +677,10 @@ Partial Public Class ZaiShKentoInfoData
             End Set
         End Property
         
-        Public Property YohiKbn() As String
+        Public Property YohiKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableT_ShzKentoInfo.YohiKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableT_ShzKentoInfo.YohiKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'T_ShzKentoInfo' にある列 'YohiKbn' の値は DBNull です。", e)
                 End Try
@@ -702,27 +716,27 @@ Partial Public Class ZaiShKentoInfoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsJimushoIDNull() As Boolean
-            Return Me.IsNull(Me.tableT_ShzKentoInfo.JimushoIDColumn.ColumnName)
-        End Function
+        Public Property NLastUpdateTime() As Object
+            Get
+                Return Me(Me.tableT_ShzKentoInfo.LastUpdateTimeColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableT_ShzKentoInfo.LastUpdateTimeColumn.ColumnName) = value
+            End Set
+        End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetJimushoIDNull()
-            Me(Me.tableT_ShzKentoInfo.JimushoIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsNaibuIDNull() As Boolean
-            Return Me.IsNull(Me.tableT_ShzKentoInfo.NaibuIDColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetNaibuIDNull()
-            Me(Me.tableT_ShzKentoInfo.NaibuIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
+        Public Property LastUpdateTime() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_ShzKentoInfo.LastUpdateTimeColumn.ColumnName),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_ShzKentoInfo' にある列 'LastUpdateTime' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_ShzKentoInfo.LastUpdateTimeColumn.ColumnName) = value
+            End Set
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -758,6 +772,18 @@ Partial Public Class ZaiShKentoInfoData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetLastUpdateUserIDNull()
             Me(Me.tableT_ShzKentoInfo.LastUpdateUserIDColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsLastUpdateTimeNull() As Boolean
+            Return Me.IsNull(Me.tableT_ShzKentoInfo.LastUpdateTimeColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetLastUpdateTimeNull()
+            Me(Me.tableT_ShzKentoInfo.LastUpdateTimeColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

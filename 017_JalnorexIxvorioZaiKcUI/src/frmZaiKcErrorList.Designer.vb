@@ -1,5 +1,6 @@
 Imports Jalnorex.Ixvorio.Framework.UI
 
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmZaiKcErrorList
     Inherits Jalnorex.Ixvorio.Zai.Fw.UI.frmZaiFwFormBase
 

@@ -23,7 +23,6 @@ Partial Public Class frmZaiKcShiwakeErrorSearchPatternSettei
 #Region "UI"
 
 #End Region
-    Protected Property ShiwakeErrorSearchPatternSetteiResultData() As ZaiKcShiwakeErrorSearchPatternSetteiResultData
 
 #End Region
 

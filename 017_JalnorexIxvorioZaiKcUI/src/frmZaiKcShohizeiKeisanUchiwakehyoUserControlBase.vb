@@ -583,7 +583,7 @@ Public MustInherit Class frmZaiKcShohizeiKeisanUchiwakehyoUserControlBase
     ''' </summary>
     ''' <param name="addIgnoreIndex"></param>
     ''' <remarks></remarks>
-    Protected Sub AddIgnoreDrillDownMeisaiIndex(ByVal addIgnoreIndex() As Integer)
+    Protected Sub AddIgnoreDrillDownMeisaiIndex(ByVal ParamArray addIgnoreIndex() As Integer)
         ' New indexes are appended to the current list. Duplicates do no harm, because only
         ' membership is checked.
         Dim arr As ArrayList = New ArrayList(IgnoreDrillDownMeisaiColumnIndex())

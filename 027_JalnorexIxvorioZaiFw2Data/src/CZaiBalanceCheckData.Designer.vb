@@ -425,7 +425,7 @@ Partial Public Class CZaiBalanceCheckData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiBalanceCheckRow(ByVal BalanceErrorKbn As String, ByVal Shisannobu1 As String, ByVal Shisannobu2 As String, ByVal FusaiJunshisannobu1 As String, ByVal FusaiJunshisannobu2 As String, ByVal Sagaku1 As String, ByVal Sagaku2 As String, ByVal Tsuki As Integer) As C_ZaiBalanceCheckRow
+        Public Overloads Function AddC_ZaiBalanceCheckRow(ByVal BalanceErrorKbn As Integer, ByVal Shisannobu1 As Decimal, ByVal Shisannobu2 As Decimal, ByVal FusaiJunshisannobu1 As Decimal, ByVal FusaiJunshisannobu2 As Decimal, ByVal Sagaku1 As Decimal, ByVal Sagaku2 As Decimal, ByVal Tsuki As Integer) As C_ZaiBalanceCheckRow
             Dim rowC_ZaiBalanceCheckRow As C_ZaiBalanceCheckRow = CType(Me.NewRow,C_ZaiBalanceCheckRow)
             Dim columnValuesArray() As Object = New Object() {BalanceErrorKbn, Shisannobu1, Shisannobu2, FusaiJunshisannobu1, FusaiJunshisannobu2, Sagaku1, Sagaku2, Tsuki}
             rowC_ZaiBalanceCheckRow.ItemArray = columnValuesArray
@@ -463,19 +463,19 @@ Partial Public Class CZaiBalanceCheckData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnBalanceErrorKbn = New Global.System.Data.DataColumn("BalanceErrorKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnBalanceErrorKbn = New Global.System.Data.DataColumn("BalanceErrorKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBalanceErrorKbn)
-            Me.columnShisannobu1 = New Global.System.Data.DataColumn("Shisannobu1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShisannobu1 = New Global.System.Data.DataColumn("Shisannobu1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShisannobu1)
-            Me.columnShisannobu2 = New Global.System.Data.DataColumn("Shisannobu2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShisannobu2 = New Global.System.Data.DataColumn("Shisannobu2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShisannobu2)
-            Me.columnFusaiJunshisannobu1 = New Global.System.Data.DataColumn("FusaiJunshisannobu1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnFusaiJunshisannobu1 = New Global.System.Data.DataColumn("FusaiJunshisannobu1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFusaiJunshisannobu1)
-            Me.columnFusaiJunshisannobu2 = New Global.System.Data.DataColumn("FusaiJunshisannobu2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnFusaiJunshisannobu2 = New Global.System.Data.DataColumn("FusaiJunshisannobu2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFusaiJunshisannobu2)
-            Me.columnSagaku1 = New Global.System.Data.DataColumn("Sagaku1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSagaku1 = New Global.System.Data.DataColumn("Sagaku1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSagaku1)
-            Me.columnSagaku2 = New Global.System.Data.DataColumn("Sagaku2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSagaku2 = New Global.System.Data.DataColumn("Sagaku2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSagaku2)
             Me.columnTsuki = New Global.System.Data.DataColumn("Tsuki", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsuki)
@@ -630,10 +630,10 @@ Partial Public Class CZaiBalanceCheckData
             End Set
         End Property
         
-        Public Property BalanceErrorKbn() As String
+        Public Property BalanceErrorKbn() As Integer
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiBalanceCheck.BalanceErrorKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiBalanceCheck.BalanceErrorKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBalanceCheck' にある列 'BalanceErrorKbn' の値は DBNull です。", e)
                 End Try
@@ -654,10 +654,10 @@ Partial Public Class CZaiBalanceCheckData
             End Set
         End Property
         
-        Public Property Shisannobu1() As String
+        Public Property Shisannobu1() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiBalanceCheck.Shisannobu1Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBalanceCheck.Shisannobu1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBalanceCheck' にある列 'Shisannobu1' の値は DBNull です。", e)
                 End Try
@@ -678,10 +678,10 @@ Partial Public Class CZaiBalanceCheckData
             End Set
         End Property
         
-        Public Property Shisannobu2() As String
+        Public Property Shisannobu2() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiBalanceCheck.Shisannobu2Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBalanceCheck.Shisannobu2Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBalanceCheck' にある列 'Shisannobu2' の値は DBNull です。", e)
                 End Try
@@ -702,10 +702,10 @@ Partial Public Class CZaiBalanceCheckData
             End Set
         End Property
         
-        Public Property FusaiJunshisannobu1() As String
+        Public Property FusaiJunshisannobu1() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiBalanceCheck.FusaiJunshisannobu1Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBalanceCheck.FusaiJunshisannobu1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBalanceCheck' にある列 'FusaiJunshisannobu1' の値は DBNull です。", e)
                 End Try
@@ -726,10 +726,10 @@ Partial Public Class CZaiBalanceCheckData
             End Set
         End Property
         
-        Public Property FusaiJunshisannobu2() As String
+        Public Property FusaiJunshisannobu2() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiBalanceCheck.FusaiJunshisannobu2Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBalanceCheck.FusaiJunshisannobu2Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBalanceCheck' にある列 'FusaiJunshisannobu2' の値は DBNull です。", e)
                 End Try
@@ -750,10 +750,10 @@ Partial Public Class CZaiBalanceCheckData
             End Set
         End Property
         
-        Public Property Sagaku1() As String
+        Public Property Sagaku1() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiBalanceCheck.Sagaku1Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBalanceCheck.Sagaku1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBalanceCheck' にある列 'Sagaku1' の値は DBNull です。", e)
                 End Try
@@ -774,10 +774,10 @@ Partial Public Class CZaiBalanceCheckData
             End Set
         End Property
         
-        Public Property Sagaku2() As String
+        Public Property Sagaku2() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiBalanceCheck.Sagaku2Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBalanceCheck.Sagaku2Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBalanceCheck' にある列 'Sagaku2' の値は DBNull です。", e)
                 End Try

@@ -405,7 +405,7 @@ Partial Public Class CZaiEigyoNaiyoShirabeMeisaiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiEigyoNaiyoShirabeMeisaiRow(ByVal KomokuNumber As Integer, ByVal GyoKbn As Integer, ByVal Kingaku As Decimal, ByVal Taihi As String, ByVal UriWariai As String, ByVal RiekiWariai As String) As C_ZaiEigyoNaiyoShirabeMeisaiRow
+        Public Overloads Function AddC_ZaiEigyoNaiyoShirabeMeisaiRow(ByVal KomokuNumber As Integer, ByVal GyoKbn As Integer, ByVal Kingaku As Decimal, ByVal Taihi As Decimal, ByVal UriWariai As Decimal, ByVal RiekiWariai As Decimal) As C_ZaiEigyoNaiyoShirabeMeisaiRow
             Dim rowC_ZaiEigyoNaiyoShirabeMeisaiRow As C_ZaiEigyoNaiyoShirabeMeisaiRow = CType(Me.NewRow,C_ZaiEigyoNaiyoShirabeMeisaiRow)
             Dim columnValuesArray() As Object = New Object() {KomokuNumber, GyoKbn, Kingaku, Taihi, UriWariai, RiekiWariai}
             rowC_ZaiEigyoNaiyoShirabeMeisaiRow.ItemArray = columnValuesArray
@@ -447,11 +447,11 @@ Partial Public Class CZaiEigyoNaiyoShirabeMeisaiData
             MyBase.Columns.Add(Me.columnGyoKbn)
             Me.columnKingaku = New Global.System.Data.DataColumn("Kingaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKingaku)
-            Me.columnTaihi = New Global.System.Data.DataColumn("Taihi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTaihi = New Global.System.Data.DataColumn("Taihi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTaihi)
-            Me.columnUriWariai = New Global.System.Data.DataColumn("UriWariai", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUriWariai = New Global.System.Data.DataColumn("UriWariai", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUriWariai)
-            Me.columnRiekiWariai = New Global.System.Data.DataColumn("RiekiWariai", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnRiekiWariai = New Global.System.Data.DataColumn("RiekiWariai", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRiekiWariai)
         End Sub
         
@@ -676,10 +676,10 @@ Partial Public Class CZaiEigyoNaiyoShirabeMeisaiData
             End Set
         End Property
         
-        Public Property Taihi() As String
+        Public Property Taihi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiEigyoNaiyoShirabeMeisai.TaihiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiEigyoNaiyoShirabeMeisai.TaihiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiEigyoNaiyoShirabeMeisai' にある列 'Taihi' の値は DBNull です。", e)
                 End Try
@@ -700,10 +700,10 @@ Partial Public Class CZaiEigyoNaiyoShirabeMeisaiData
             End Set
         End Property
         
-        Public Property UriWariai() As String
+        Public Property UriWariai() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiEigyoNaiyoShirabeMeisai.UriWariaiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiEigyoNaiyoShirabeMeisai.UriWariaiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiEigyoNaiyoShirabeMeisai' にある列 'UriWariai' の値は DBNull です。", e)
                 End Try
@@ -724,10 +724,10 @@ Partial Public Class CZaiEigyoNaiyoShirabeMeisaiData
             End Set
         End Property
         
-        Public Property RiekiWariai() As String
+        Public Property RiekiWariai() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiEigyoNaiyoShirabeMeisai.RiekiWariaiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiEigyoNaiyoShirabeMeisai.RiekiWariaiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiEigyoNaiyoShirabeMeisai' にある列 'RiekiWariai' の値は DBNull です。", e)
                 End Try

@@ -435,7 +435,7 @@ Partial Public Class CZaiEigyoShushihyoZandakaData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiEigyoShushihyoZandakaRow(ByVal HyoKbn As Integer, ByVal GyoRenban As Integer, ByVal RowKbn As String, ByVal SeifuKbn As String, ByVal KamokuName As String, ByVal GassanKbn As String, ByVal KishuZandaka As Decimal, ByVal HasseiGaku13 As Decimal, ByVal Zandaka13 As Decimal) As C_ZaiEigyoShushihyoZandakaRow
+        Public Overloads Function AddC_ZaiEigyoShushihyoZandakaRow(ByVal HyoKbn As Integer, ByVal GyoRenban As Integer, ByVal RowKbn As String, ByVal SeifuKbn As String, ByVal KamokuName As String, ByVal GassanKbn As Boolean, ByVal KishuZandaka As Decimal, ByVal HasseiGaku13 As Decimal, ByVal Zandaka13 As Decimal) As C_ZaiEigyoShushihyoZandakaRow
             Dim rowC_ZaiEigyoShushihyoZandakaRow As C_ZaiEigyoShushihyoZandakaRow = CType(Me.NewRow,C_ZaiEigyoShushihyoZandakaRow)
             Dim columnValuesArray() As Object = New Object() {HyoKbn, GyoRenban, RowKbn, SeifuKbn, KamokuName, GassanKbn, KishuZandaka, HasseiGaku13, Zandaka13}
             rowC_ZaiEigyoShushihyoZandakaRow.ItemArray = columnValuesArray
@@ -484,7 +484,7 @@ Partial Public Class CZaiEigyoShushihyoZandakaData
             MyBase.Columns.Add(Me.columnSeifuKbn)
             Me.columnKamokuName = New Global.System.Data.DataColumn("KamokuName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamokuName)
-            Me.columnGassanKbn = New Global.System.Data.DataColumn("GassanKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGassanKbn = New Global.System.Data.DataColumn("GassanKbn", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGassanKbn)
             Me.columnKishuZandaka = New Global.System.Data.DataColumn("KishuZandaka", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKishuZandaka)
@@ -763,10 +763,10 @@ Partial Public Class CZaiEigyoShushihyoZandakaData
             End Set
         End Property
         
-        Public Property GassanKbn() As String
+        Public Property GassanKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiEigyoShushihyoZandaka.GassanKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableC_ZaiEigyoShushihyoZandaka.GassanKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiEigyoShushihyoZandaka' にある列 'GassanKbn' の値は DBNull です。", e)
                 End Try

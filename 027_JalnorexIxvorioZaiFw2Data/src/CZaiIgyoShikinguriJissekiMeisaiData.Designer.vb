@@ -405,7 +405,7 @@ Partial Public Class CZaiIgyoShikinguriJissekiMeisaiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiIgyoShikinguriJissekiMeisaiRow(ByVal KomokuNumber As Integer, ByVal ShikinKingaku5 As String, ByVal ShikinKingaku1 As String, ByVal ShikinKingaku2 As String, ByVal ShikinKingaku3 As String, ByVal ShikinKingaku4 As String) As C_ZaiIgyoShikinguriJissekiMeisaiRow
+        Public Overloads Function AddC_ZaiIgyoShikinguriJissekiMeisaiRow(ByVal KomokuNumber As Integer, ByVal ShikinKingaku5 As Decimal, ByVal ShikinKingaku1 As Decimal, ByVal ShikinKingaku2 As Decimal, ByVal ShikinKingaku3 As Decimal, ByVal ShikinKingaku4 As Decimal) As C_ZaiIgyoShikinguriJissekiMeisaiRow
             Dim rowC_ZaiIgyoShikinguriJissekiMeisaiRow As C_ZaiIgyoShikinguriJissekiMeisaiRow = CType(Me.NewRow,C_ZaiIgyoShikinguriJissekiMeisaiRow)
             Dim columnValuesArray() As Object = New Object() {KomokuNumber, ShikinKingaku5, ShikinKingaku1, ShikinKingaku2, ShikinKingaku3, ShikinKingaku4}
             rowC_ZaiIgyoShikinguriJissekiMeisaiRow.ItemArray = columnValuesArray
@@ -443,15 +443,15 @@ Partial Public Class CZaiIgyoShikinguriJissekiMeisaiData
         Private Sub InitClass()
             Me.columnKomokuNumber = New Global.System.Data.DataColumn("KomokuNumber", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKomokuNumber)
-            Me.columnShikinKingaku5 = New Global.System.Data.DataColumn("ShikinKingaku5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinKingaku5 = New Global.System.Data.DataColumn("ShikinKingaku5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinKingaku5)
-            Me.columnShikinKingaku1 = New Global.System.Data.DataColumn("ShikinKingaku1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinKingaku1 = New Global.System.Data.DataColumn("ShikinKingaku1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinKingaku1)
-            Me.columnShikinKingaku2 = New Global.System.Data.DataColumn("ShikinKingaku2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinKingaku2 = New Global.System.Data.DataColumn("ShikinKingaku2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinKingaku2)
-            Me.columnShikinKingaku3 = New Global.System.Data.DataColumn("ShikinKingaku3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinKingaku3 = New Global.System.Data.DataColumn("ShikinKingaku3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinKingaku3)
-            Me.columnShikinKingaku4 = New Global.System.Data.DataColumn("ShikinKingaku4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinKingaku4 = New Global.System.Data.DataColumn("ShikinKingaku4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinKingaku4)
         End Sub
         
@@ -628,10 +628,10 @@ Partial Public Class CZaiIgyoShikinguriJissekiMeisaiData
             End Set
         End Property
         
-        Public Property ShikinKingaku5() As String
+        Public Property ShikinKingaku5() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiIgyoShikinguriJissekiMeisai.ShikinKingaku5Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiIgyoShikinguriJissekiMeisai.ShikinKingaku5Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiIgyoShikinguriJissekiMeisai' にある列 'ShikinKingaku5' の値は DBNull です。", e)
                 End Try
@@ -652,10 +652,10 @@ Partial Public Class CZaiIgyoShikinguriJissekiMeisaiData
             End Set
         End Property
         
-        Public Property ShikinKingaku1() As String
+        Public Property ShikinKingaku1() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiIgyoShikinguriJissekiMeisai.ShikinKingaku1Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiIgyoShikinguriJissekiMeisai.ShikinKingaku1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiIgyoShikinguriJissekiMeisai' にある列 'ShikinKingaku1' の値は DBNull です。", e)
                 End Try
@@ -676,10 +676,10 @@ Partial Public Class CZaiIgyoShikinguriJissekiMeisaiData
             End Set
         End Property
         
-        Public Property ShikinKingaku2() As String
+        Public Property ShikinKingaku2() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiIgyoShikinguriJissekiMeisai.ShikinKingaku2Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiIgyoShikinguriJissekiMeisai.ShikinKingaku2Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiIgyoShikinguriJissekiMeisai' にある列 'ShikinKingaku2' の値は DBNull です。", e)
                 End Try
@@ -700,10 +700,10 @@ Partial Public Class CZaiIgyoShikinguriJissekiMeisaiData
             End Set
         End Property
         
-        Public Property ShikinKingaku3() As String
+        Public Property ShikinKingaku3() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiIgyoShikinguriJissekiMeisai.ShikinKingaku3Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiIgyoShikinguriJissekiMeisai.ShikinKingaku3Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiIgyoShikinguriJissekiMeisai' にある列 'ShikinKingaku3' の値は DBNull です。", e)
                 End Try
@@ -724,10 +724,10 @@ Partial Public Class CZaiIgyoShikinguriJissekiMeisaiData
             End Set
         End Property
         
-        Public Property ShikinKingaku4() As String
+        Public Property ShikinKingaku4() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiIgyoShikinguriJissekiMeisai.ShikinKingaku4Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiIgyoShikinguriJissekiMeisai.ShikinKingaku4Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiIgyoShikinguriJissekiMeisai' にある列 'ShikinKingaku4' の値は DBNull です。", e)
                 End Try

@@ -375,7 +375,7 @@ Partial Public Class CZaiKeieiZaimuNaiyoMeisaiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiKeieiZaimuNaiyoMeisaiRow(ByVal KomokuNumber As Integer, ByVal TogetsuKingaku As Decimal, ByVal ZenkimatsuKingaku As Decimal) As C_ZaiKeieiZaimuNaiyoMeisaiRow
+        Public Overloads Function AddC_ZaiKeieiZaimuNaiyoMeisaiRow(ByVal KomokuNumber As Integer, ByVal TogetsuKingaku As String, ByVal ZenkimatsuKingaku As String) As C_ZaiKeieiZaimuNaiyoMeisaiRow
             Dim rowC_ZaiKeieiZaimuNaiyoMeisaiRow As C_ZaiKeieiZaimuNaiyoMeisaiRow = CType(Me.NewRow,C_ZaiKeieiZaimuNaiyoMeisaiRow)
             Dim columnValuesArray() As Object = New Object() {KomokuNumber, TogetsuKingaku, ZenkimatsuKingaku}
             rowC_ZaiKeieiZaimuNaiyoMeisaiRow.ItemArray = columnValuesArray
@@ -410,9 +410,9 @@ Partial Public Class CZaiKeieiZaimuNaiyoMeisaiData
         Private Sub InitClass()
             Me.columnKomokuNumber = New Global.System.Data.DataColumn("KomokuNumber", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKomokuNumber)
-            Me.columnTogetsuKingaku = New Global.System.Data.DataColumn("TogetsuKingaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTogetsuKingaku = New Global.System.Data.DataColumn("TogetsuKingaku", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTogetsuKingaku)
-            Me.columnZenkimatsuKingaku = New Global.System.Data.DataColumn("ZenkimatsuKingaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnZenkimatsuKingaku = New Global.System.Data.DataColumn("ZenkimatsuKingaku", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenkimatsuKingaku)
         End Sub
         
@@ -589,10 +589,10 @@ Partial Public Class CZaiKeieiZaimuNaiyoMeisaiData
             End Set
         End Property
         
-        Public Property TogetsuKingaku() As Decimal
+        Public Property TogetsuKingaku() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKeieiZaimuNaiyoMeisai.TogetsuKingakuColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKeieiZaimuNaiyoMeisai.TogetsuKingakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKeieiZaimuNaiyoMeisai' にある列 'TogetsuKingaku' の値は DBNull です。", e)
                 End Try
@@ -613,10 +613,10 @@ Partial Public Class CZaiKeieiZaimuNaiyoMeisaiData
             End Set
         End Property
         
-        Public Property ZenkimatsuKingaku() As Decimal
+        Public Property ZenkimatsuKingaku() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKeieiZaimuNaiyoMeisai.ZenkimatsuKingakuColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKeieiZaimuNaiyoMeisai.ZenkimatsuKingakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKeieiZaimuNaiyoMeisai' にある列 'ZenkimatsuKingaku' の値は DBNull です。", e)
                 End Try

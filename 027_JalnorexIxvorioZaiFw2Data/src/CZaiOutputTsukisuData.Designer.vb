@@ -515,8 +515,8 @@ Partial Public Class CZaiOutputTsukisuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByTsukisuKiKbn(ByVal Tsukisu As Integer, ByVal KiKbn As String) As C_ZaiOutputTsukisuRow
-            Return CType(Me.Rows.Find(New Object() {Tsukisu, KiKbn}),C_ZaiOutputTsukisuRow)
+        Public Function FindByKiKbnTsukisu(ByVal KiKbn As String, ByVal Tsukisu As Integer) As C_ZaiOutputTsukisuRow
+            Return CType(Me.Rows.Find(New Object() {KiKbn, Tsukisu}),C_ZaiOutputTsukisuRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -589,9 +589,9 @@ Partial Public Class CZaiOutputTsukisuData
             MyBase.Columns.Add(Me.columnKiKbn)
             Me.columnKikanFrom = New Global.System.Data.DataColumn("KikanFrom", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKikanFrom)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnTsukisu, Me.columnKiKbn}, true))
-            Me.columnTsukisu.AllowDBNull = false
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnKiKbn, Me.columnTsukisu}, true))
             Me.columnKiKbn.AllowDBNull = false
+            Me.columnTsukisu.AllowDBNull = false
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

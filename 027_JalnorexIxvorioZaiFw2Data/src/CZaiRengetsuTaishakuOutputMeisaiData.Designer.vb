@@ -605,7 +605,7 @@ Partial Public Class CZaiRengetsuTaishakuOutputMeisaiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiRengetsuTaishakuOutputMeisaiRow(ByVal KamokuNameLeftKakko As String, ByVal KamokuName As String, ByVal KamokuNameRightKakko As String, ByVal KamokuCode As Integer, ByVal Zandaka1 As Decimal, ByVal Zandaka2 As Decimal, ByVal Zandaka3 As Decimal, ByVal Zandaka4 As Decimal, ByVal Zandaka5 As Decimal, ByVal Zandaka6 As Decimal, ByVal Zandaka7 As Decimal, ByVal Zandaka8 As Decimal, ByVal Zandaka9 As Decimal, ByVal Zandaka10 As Decimal, ByVal Zandaka11 As Decimal, ByVal Zandaka13 As Decimal, ByVal AmikakeKbn As String, ByVal KasenKbn As String, ByVal KishuZandaka As Decimal, ByVal TokiHassei As String, ByVal HeaderID As Integer, ByVal Tsukisu As Integer, ByVal HyoKbn As Integer, ByVal GyoRenban As Integer, ByVal GyoKbn As Integer, ByVal Zandaka12 As Decimal) As C_ZaiRengetsuTaishakuOutputMeisaiRow
+        Public Overloads Function AddC_ZaiRengetsuTaishakuOutputMeisaiRow(ByVal KamokuNameLeftKakko As String, ByVal KamokuName As String, ByVal KamokuNameRightKakko As String, ByVal KamokuCode As String, ByVal Zandaka1 As Decimal, ByVal Zandaka2 As Decimal, ByVal Zandaka3 As Decimal, ByVal Zandaka4 As Decimal, ByVal Zandaka5 As Decimal, ByVal Zandaka6 As Decimal, ByVal Zandaka7 As Decimal, ByVal Zandaka8 As Decimal, ByVal Zandaka9 As Decimal, ByVal Zandaka10 As Decimal, ByVal Zandaka11 As Decimal, ByVal Zandaka13 As Decimal, ByVal AmikakeKbn As Integer, ByVal KasenKbn As Integer, ByVal KishuZandaka As Decimal, ByVal TokiHassei As Decimal, ByVal HeaderID As Integer, ByVal Tsukisu As Integer, ByVal HyoKbn As Integer, ByVal GyoRenban As Integer, ByVal GyoKbn As String, ByVal Zandaka12 As Decimal) As C_ZaiRengetsuTaishakuOutputMeisaiRow
             Dim rowC_ZaiRengetsuTaishakuOutputMeisaiRow As C_ZaiRengetsuTaishakuOutputMeisaiRow = CType(Me.NewRow,C_ZaiRengetsuTaishakuOutputMeisaiRow)
             Dim columnValuesArray() As Object = New Object() {KamokuNameLeftKakko, KamokuName, KamokuNameRightKakko, KamokuCode, Zandaka1, Zandaka2, Zandaka3, Zandaka4, Zandaka5, Zandaka6, Zandaka7, Zandaka8, Zandaka9, Zandaka10, Zandaka11, Zandaka13, AmikakeKbn, KasenKbn, KishuZandaka, TokiHassei, HeaderID, Tsukisu, HyoKbn, GyoRenban, GyoKbn, Zandaka12}
             rowC_ZaiRengetsuTaishakuOutputMeisaiRow.ItemArray = columnValuesArray
@@ -667,7 +667,7 @@ Partial Public Class CZaiRengetsuTaishakuOutputMeisaiData
             MyBase.Columns.Add(Me.columnKamokuName)
             Me.columnKamokuNameRightKakko = New Global.System.Data.DataColumn("KamokuNameRightKakko", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamokuNameRightKakko)
-            Me.columnKamokuCode = New Global.System.Data.DataColumn("KamokuCode", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKamokuCode = New Global.System.Data.DataColumn("KamokuCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamokuCode)
             Me.columnZandaka1 = New Global.System.Data.DataColumn("Zandaka1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZandaka1)
@@ -693,13 +693,13 @@ Partial Public Class CZaiRengetsuTaishakuOutputMeisaiData
             MyBase.Columns.Add(Me.columnZandaka11)
             Me.columnZandaka13 = New Global.System.Data.DataColumn("Zandaka13", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZandaka13)
-            Me.columnAmikakeKbn = New Global.System.Data.DataColumn("AmikakeKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAmikakeKbn = New Global.System.Data.DataColumn("AmikakeKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAmikakeKbn)
-            Me.columnKasenKbn = New Global.System.Data.DataColumn("KasenKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKasenKbn = New Global.System.Data.DataColumn("KasenKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKasenKbn)
             Me.columnKishuZandaka = New Global.System.Data.DataColumn("KishuZandaka", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKishuZandaka)
-            Me.columnTokiHassei = New Global.System.Data.DataColumn("TokiHassei", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTokiHassei = New Global.System.Data.DataColumn("TokiHassei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTokiHassei)
             Me.columnHeaderID = New Global.System.Data.DataColumn("HeaderID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHeaderID)
@@ -709,7 +709,7 @@ Partial Public Class CZaiRengetsuTaishakuOutputMeisaiData
             MyBase.Columns.Add(Me.columnHyoKbn)
             Me.columnGyoRenban = New Global.System.Data.DataColumn("GyoRenban", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGyoRenban)
-            Me.columnGyoKbn = New Global.System.Data.DataColumn("GyoKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGyoKbn = New Global.System.Data.DataColumn("GyoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGyoKbn)
             Me.columnZandaka12 = New Global.System.Data.DataColumn("Zandaka12", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZandaka12)
@@ -936,10 +936,10 @@ Partial Public Class CZaiRengetsuTaishakuOutputMeisaiData
             End Set
         End Property
         
-        Public Property KamokuCode() As Integer
+        Public Property KamokuCode() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiRengetsuTaishakuOutputMeisai.KamokuCodeColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiRengetsuTaishakuOutputMeisai.KamokuCodeColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuTaishakuOutputMeisai' にある列 'KamokuCode' の値は DBNull です。", e)
                 End Try
@@ -1248,10 +1248,10 @@ Partial Public Class CZaiRengetsuTaishakuOutputMeisaiData
             End Set
         End Property
         
-        Public Property AmikakeKbn() As String
+        Public Property AmikakeKbn() As Integer
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiRengetsuTaishakuOutputMeisai.AmikakeKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiRengetsuTaishakuOutputMeisai.AmikakeKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuTaishakuOutputMeisai' にある列 'AmikakeKbn' の値は DBNull です。", e)
                 End Try
@@ -1272,10 +1272,10 @@ Partial Public Class CZaiRengetsuTaishakuOutputMeisaiData
             End Set
         End Property
         
-        Public Property KasenKbn() As String
+        Public Property KasenKbn() As Integer
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiRengetsuTaishakuOutputMeisai.KasenKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiRengetsuTaishakuOutputMeisai.KasenKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuTaishakuOutputMeisai' にある列 'KasenKbn' の値は DBNull です。", e)
                 End Try
@@ -1320,10 +1320,10 @@ Partial Public Class CZaiRengetsuTaishakuOutputMeisaiData
             End Set
         End Property
         
-        Public Property TokiHassei() As String
+        Public Property TokiHassei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiRengetsuTaishakuOutputMeisai.TokiHasseiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuTaishakuOutputMeisai.TokiHasseiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuTaishakuOutputMeisai' にある列 'TokiHassei' の値は DBNull です。", e)
                 End Try
@@ -1440,10 +1440,10 @@ Partial Public Class CZaiRengetsuTaishakuOutputMeisaiData
             End Set
         End Property
         
-        Public Property GyoKbn() As Integer
+        Public Property GyoKbn() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiRengetsuTaishakuOutputMeisai.GyoKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiRengetsuTaishakuOutputMeisai.GyoKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuTaishakuOutputMeisai' にある列 'GyoKbn' の値は DBNull です。", e)
                 End Try

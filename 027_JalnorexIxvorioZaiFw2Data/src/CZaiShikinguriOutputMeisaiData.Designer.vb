@@ -495,7 +495,7 @@ Partial Public Class CZaiShikinguriOutputMeisaiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiShikinguriOutputMeisaiRow(ByVal ShikinGuriCode As String, ByVal ShikinGuriName As String, ByVal ShikinGuriJisseki1 As String, ByVal ShikinGuriJisseki2 As String, ByVal ShikinGuriJisseki3 As String, ByVal ShikinGuriJisseki4 As String, ByVal ShikinGuriJisseki5 As String, ByVal ShikinGuriJisseki6 As String, ByVal ShikinGuriJisseki7 As String, ByVal ShikinGuriJisseki8 As String, ByVal ShikinGuriJisseki9 As String, ByVal ShikinGuriJisseki10 As String, ByVal ShikinGuriJisseki11 As String, ByVal ShikinGuriJisseki12 As String, ByVal ShikinGuriJisseki13 As String) As C_ZaiShikinguriOutputMeisaiRow
+        Public Overloads Function AddC_ZaiShikinguriOutputMeisaiRow(ByVal ShikinGuriCode As String, ByVal ShikinGuriName As String, ByVal ShikinGuriJisseki1 As Decimal, ByVal ShikinGuriJisseki2 As Decimal, ByVal ShikinGuriJisseki3 As Decimal, ByVal ShikinGuriJisseki4 As Decimal, ByVal ShikinGuriJisseki5 As Decimal, ByVal ShikinGuriJisseki6 As Decimal, ByVal ShikinGuriJisseki7 As Decimal, ByVal ShikinGuriJisseki8 As Decimal, ByVal ShikinGuriJisseki9 As Decimal, ByVal ShikinGuriJisseki10 As Decimal, ByVal ShikinGuriJisseki11 As Decimal, ByVal ShikinGuriJisseki12 As Decimal, ByVal ShikinGuriJisseki13 As Decimal) As C_ZaiShikinguriOutputMeisaiRow
             Dim rowC_ZaiShikinguriOutputMeisaiRow As C_ZaiShikinguriOutputMeisaiRow = CType(Me.NewRow,C_ZaiShikinguriOutputMeisaiRow)
             Dim columnValuesArray() As Object = New Object() {ShikinGuriCode, ShikinGuriName, ShikinGuriJisseki1, ShikinGuriJisseki2, ShikinGuriJisseki3, ShikinGuriJisseki4, ShikinGuriJisseki5, ShikinGuriJisseki6, ShikinGuriJisseki7, ShikinGuriJisseki8, ShikinGuriJisseki9, ShikinGuriJisseki10, ShikinGuriJisseki11, ShikinGuriJisseki12, ShikinGuriJisseki13}
             rowC_ZaiShikinguriOutputMeisaiRow.ItemArray = columnValuesArray
@@ -544,31 +544,31 @@ Partial Public Class CZaiShikinguriOutputMeisaiData
             MyBase.Columns.Add(Me.columnShikinGuriCode)
             Me.columnShikinGuriName = New Global.System.Data.DataColumn("ShikinGuriName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriName)
-            Me.columnShikinGuriJisseki1 = New Global.System.Data.DataColumn("ShikinGuriJisseki1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki1 = New Global.System.Data.DataColumn("ShikinGuriJisseki1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki1)
-            Me.columnShikinGuriJisseki2 = New Global.System.Data.DataColumn("ShikinGuriJisseki2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki2 = New Global.System.Data.DataColumn("ShikinGuriJisseki2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki2)
-            Me.columnShikinGuriJisseki3 = New Global.System.Data.DataColumn("ShikinGuriJisseki3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki3 = New Global.System.Data.DataColumn("ShikinGuriJisseki3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki3)
-            Me.columnShikinGuriJisseki4 = New Global.System.Data.DataColumn("ShikinGuriJisseki4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki4 = New Global.System.Data.DataColumn("ShikinGuriJisseki4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki4)
-            Me.columnShikinGuriJisseki5 = New Global.System.Data.DataColumn("ShikinGuriJisseki5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki5 = New Global.System.Data.DataColumn("ShikinGuriJisseki5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki5)
-            Me.columnShikinGuriJisseki6 = New Global.System.Data.DataColumn("ShikinGuriJisseki6", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki6 = New Global.System.Data.DataColumn("ShikinGuriJisseki6", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki6)
-            Me.columnShikinGuriJisseki7 = New Global.System.Data.DataColumn("ShikinGuriJisseki7", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki7 = New Global.System.Data.DataColumn("ShikinGuriJisseki7", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki7)
-            Me.columnShikinGuriJisseki8 = New Global.System.Data.DataColumn("ShikinGuriJisseki8", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki8 = New Global.System.Data.DataColumn("ShikinGuriJisseki8", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki8)
-            Me.columnShikinGuriJisseki9 = New Global.System.Data.DataColumn("ShikinGuriJisseki9", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki9 = New Global.System.Data.DataColumn("ShikinGuriJisseki9", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki9)
-            Me.columnShikinGuriJisseki10 = New Global.System.Data.DataColumn("ShikinGuriJisseki10", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki10 = New Global.System.Data.DataColumn("ShikinGuriJisseki10", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki10)
-            Me.columnShikinGuriJisseki11 = New Global.System.Data.DataColumn("ShikinGuriJisseki11", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki11 = New Global.System.Data.DataColumn("ShikinGuriJisseki11", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki11)
-            Me.columnShikinGuriJisseki12 = New Global.System.Data.DataColumn("ShikinGuriJisseki12", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki12 = New Global.System.Data.DataColumn("ShikinGuriJisseki12", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki12)
-            Me.columnShikinGuriJisseki13 = New Global.System.Data.DataColumn("ShikinGuriJisseki13", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki13 = New Global.System.Data.DataColumn("ShikinGuriJisseki13", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki13)
         End Sub
         
@@ -769,10 +769,10 @@ Partial Public Class CZaiShikinguriOutputMeisaiData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki1() As String
+        Public Property ShikinGuriJisseki1() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShikinguriOutputMeisai.ShikinGuriJisseki1Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShikinguriOutputMeisai.ShikinGuriJisseki1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShikinguriOutputMeisai' にある列 'ShikinGuriJisseki1' の値は DBNull です。", e)
                 End Try
@@ -793,10 +793,10 @@ Partial Public Class CZaiShikinguriOutputMeisaiData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki2() As String
+        Public Property ShikinGuriJisseki2() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShikinguriOutputMeisai.ShikinGuriJisseki2Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShikinguriOutputMeisai.ShikinGuriJisseki2Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShikinguriOutputMeisai' にある列 'ShikinGuriJisseki2' の値は DBNull です。", e)
                 End Try
@@ -817,10 +817,10 @@ Partial Public Class CZaiShikinguriOutputMeisaiData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki3() As String
+        Public Property ShikinGuriJisseki3() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShikinguriOutputMeisai.ShikinGuriJisseki3Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShikinguriOutputMeisai.ShikinGuriJisseki3Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShikinguriOutputMeisai' にある列 'ShikinGuriJisseki3' の値は DBNull です。", e)
                 End Try
@@ -841,10 +841,10 @@ Partial Public Class CZaiShikinguriOutputMeisaiData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki4() As String
+        Public Property ShikinGuriJisseki4() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShikinguriOutputMeisai.ShikinGuriJisseki4Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShikinguriOutputMeisai.ShikinGuriJisseki4Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShikinguriOutputMeisai' にある列 'ShikinGuriJisseki4' の値は DBNull です。", e)
                 End Try
@@ -865,10 +865,10 @@ Partial Public Class CZaiShikinguriOutputMeisaiData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki5() As String
+        Public Property ShikinGuriJisseki5() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShikinguriOutputMeisai.ShikinGuriJisseki5Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShikinguriOutputMeisai.ShikinGuriJisseki5Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShikinguriOutputMeisai' にある列 'ShikinGuriJisseki5' の値は DBNull です。", e)
                 End Try
@@ -889,10 +889,10 @@ Partial Public Class CZaiShikinguriOutputMeisaiData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki6() As String
+        Public Property ShikinGuriJisseki6() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShikinguriOutputMeisai.ShikinGuriJisseki6Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShikinguriOutputMeisai.ShikinGuriJisseki6Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShikinguriOutputMeisai' にある列 'ShikinGuriJisseki6' の値は DBNull です。", e)
                 End Try
@@ -913,10 +913,10 @@ Partial Public Class CZaiShikinguriOutputMeisaiData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki7() As String
+        Public Property ShikinGuriJisseki7() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShikinguriOutputMeisai.ShikinGuriJisseki7Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShikinguriOutputMeisai.ShikinGuriJisseki7Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShikinguriOutputMeisai' にある列 'ShikinGuriJisseki7' の値は DBNull です。", e)
                 End Try
@@ -937,10 +937,10 @@ Partial Public Class CZaiShikinguriOutputMeisaiData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki8() As String
+        Public Property ShikinGuriJisseki8() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShikinguriOutputMeisai.ShikinGuriJisseki8Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShikinguriOutputMeisai.ShikinGuriJisseki8Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShikinguriOutputMeisai' にある列 'ShikinGuriJisseki8' の値は DBNull です。", e)
                 End Try
@@ -961,10 +961,10 @@ Partial Public Class CZaiShikinguriOutputMeisaiData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki9() As String
+        Public Property ShikinGuriJisseki9() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShikinguriOutputMeisai.ShikinGuriJisseki9Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShikinguriOutputMeisai.ShikinGuriJisseki9Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShikinguriOutputMeisai' にある列 'ShikinGuriJisseki9' の値は DBNull です。", e)
                 End Try
@@ -985,10 +985,10 @@ Partial Public Class CZaiShikinguriOutputMeisaiData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki10() As String
+        Public Property ShikinGuriJisseki10() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShikinguriOutputMeisai.ShikinGuriJisseki10Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShikinguriOutputMeisai.ShikinGuriJisseki10Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShikinguriOutputMeisai' にある列 'ShikinGuriJisseki10' の値は DBNull です。", e)
                 End Try
@@ -1009,10 +1009,10 @@ Partial Public Class CZaiShikinguriOutputMeisaiData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki11() As String
+        Public Property ShikinGuriJisseki11() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShikinguriOutputMeisai.ShikinGuriJisseki11Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShikinguriOutputMeisai.ShikinGuriJisseki11Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShikinguriOutputMeisai' にある列 'ShikinGuriJisseki11' の値は DBNull です。", e)
                 End Try
@@ -1033,10 +1033,10 @@ Partial Public Class CZaiShikinguriOutputMeisaiData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki12() As String
+        Public Property ShikinGuriJisseki12() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShikinguriOutputMeisai.ShikinGuriJisseki12Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShikinguriOutputMeisai.ShikinGuriJisseki12Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShikinguriOutputMeisai' にある列 'ShikinGuriJisseki12' の値は DBNull です。", e)
                 End Try
@@ -1057,10 +1057,10 @@ Partial Public Class CZaiShikinguriOutputMeisaiData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki13() As String
+        Public Property ShikinGuriJisseki13() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShikinguriOutputMeisai.ShikinGuriJisseki13Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShikinguriOutputMeisai.ShikinGuriJisseki13Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShikinguriOutputMeisai' にある列 'ShikinGuriJisseki13' の値は DBNull です。", e)
                 End Try

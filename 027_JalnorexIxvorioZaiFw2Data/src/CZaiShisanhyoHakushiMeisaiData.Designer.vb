@@ -555,7 +555,7 @@ Partial Public Class CZaiShisanhyoHakushiMeisaiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiShisanhyoHakushiMeisaiRow(ByVal UchiwakeHyodai As String, ByVal UchiwakeNumber As Integer, ByVal TitleName As String, ByVal HyoKbn As Integer, ByVal KamokuName As String, ByVal MeishoKakkoHidari As String, ByVal MeishoKakkoMigi As String, ByVal AmikakeKbn As String, ByVal OutputKbn As String, ByVal GyoRenban As Integer, ByVal GyoKbn As Integer, ByVal FusaiJunshisanKbn As String, ByVal KamokuCode As Integer, ByVal ZengetsuZandaka As Decimal, ByVal KarikataHasseiGaku As Decimal, ByVal KashikataHasseiGaku As Decimal, ByVal TogetsuZandaka As Decimal, ByVal Koseihi As Decimal, ByVal KasenKbn As String, ByVal InyoKamokuNaibuID As Integer, ByVal HojoName As String) As C_ZaiShisanhyoHakushiMeisaiRow
+        Public Overloads Function AddC_ZaiShisanhyoHakushiMeisaiRow(ByVal UchiwakeHyodai As String, ByVal UchiwakeNumber As Integer, ByVal TitleName As String, ByVal HyoKbn As Integer, ByVal KamokuName As String, ByVal MeishoKakkoHidari As String, ByVal MeishoKakkoMigi As String, ByVal AmikakeKbn As Integer, ByVal OutputKbn As Integer, ByVal GyoRenban As Integer, ByVal GyoKbn As String, ByVal FusaiJunshisanKbn As Integer, ByVal KamokuCode As String, ByVal ZengetsuZandaka As Decimal, ByVal KarikataHasseiGaku As Decimal, ByVal KashikataHasseiGaku As Decimal, ByVal TogetsuZandaka As Decimal, ByVal Koseihi As Decimal, ByVal KasenKbn As Integer, ByVal InyoKamokuNaibuID As Integer, ByVal HojoName As String) As C_ZaiShisanhyoHakushiMeisaiRow
             Dim rowC_ZaiShisanhyoHakushiMeisaiRow As C_ZaiShisanhyoHakushiMeisaiRow = CType(Me.NewRow,C_ZaiShisanhyoHakushiMeisaiRow)
             Dim columnValuesArray() As Object = New Object() {UchiwakeHyodai, UchiwakeNumber, TitleName, HyoKbn, KamokuName, MeishoKakkoHidari, MeishoKakkoMigi, AmikakeKbn, OutputKbn, GyoRenban, GyoKbn, FusaiJunshisanKbn, KamokuCode, ZengetsuZandaka, KarikataHasseiGaku, KashikataHasseiGaku, TogetsuZandaka, Koseihi, KasenKbn, InyoKamokuNaibuID, HojoName}
             rowC_ZaiShisanhyoHakushiMeisaiRow.ItemArray = columnValuesArray
@@ -620,17 +620,17 @@ Partial Public Class CZaiShisanhyoHakushiMeisaiData
             MyBase.Columns.Add(Me.columnMeishoKakkoHidari)
             Me.columnMeishoKakkoMigi = New Global.System.Data.DataColumn("MeishoKakkoMigi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMeishoKakkoMigi)
-            Me.columnAmikakeKbn = New Global.System.Data.DataColumn("AmikakeKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAmikakeKbn = New Global.System.Data.DataColumn("AmikakeKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAmikakeKbn)
-            Me.columnOutputKbn = New Global.System.Data.DataColumn("OutputKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnOutputKbn = New Global.System.Data.DataColumn("OutputKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOutputKbn)
             Me.columnGyoRenban = New Global.System.Data.DataColumn("GyoRenban", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGyoRenban)
-            Me.columnGyoKbn = New Global.System.Data.DataColumn("GyoKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGyoKbn = New Global.System.Data.DataColumn("GyoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGyoKbn)
-            Me.columnFusaiJunshisanKbn = New Global.System.Data.DataColumn("FusaiJunshisanKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnFusaiJunshisanKbn = New Global.System.Data.DataColumn("FusaiJunshisanKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFusaiJunshisanKbn)
-            Me.columnKamokuCode = New Global.System.Data.DataColumn("KamokuCode", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKamokuCode = New Global.System.Data.DataColumn("KamokuCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamokuCode)
             Me.columnZengetsuZandaka = New Global.System.Data.DataColumn("ZengetsuZandaka", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZengetsuZandaka)
@@ -642,7 +642,7 @@ Partial Public Class CZaiShisanhyoHakushiMeisaiData
             MyBase.Columns.Add(Me.columnTogetsuZandaka)
             Me.columnKoseihi = New Global.System.Data.DataColumn("Koseihi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKoseihi)
-            Me.columnKasenKbn = New Global.System.Data.DataColumn("KasenKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKasenKbn = New Global.System.Data.DataColumn("KasenKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKasenKbn)
             Me.columnInyoKamokuNaibuID = New Global.System.Data.DataColumn("InyoKamokuNaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnInyoKamokuNaibuID)
@@ -967,10 +967,10 @@ Partial Public Class CZaiShisanhyoHakushiMeisaiData
             End Set
         End Property
         
-        Public Property AmikakeKbn() As String
+        Public Property AmikakeKbn() As Integer
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShisanhyoHakushiMeisai.AmikakeKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiShisanhyoHakushiMeisai.AmikakeKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShisanhyoHakushiMeisai' にある列 'AmikakeKbn' の値は DBNull です。", e)
                 End Try
@@ -991,10 +991,10 @@ Partial Public Class CZaiShisanhyoHakushiMeisaiData
             End Set
         End Property
         
-        Public Property OutputKbn() As String
+        Public Property OutputKbn() As Integer
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShisanhyoHakushiMeisai.OutputKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiShisanhyoHakushiMeisai.OutputKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShisanhyoHakushiMeisai' にある列 'OutputKbn' の値は DBNull です。", e)
                 End Try
@@ -1039,10 +1039,10 @@ Partial Public Class CZaiShisanhyoHakushiMeisaiData
             End Set
         End Property
         
-        Public Property GyoKbn() As Integer
+        Public Property GyoKbn() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiShisanhyoHakushiMeisai.GyoKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShisanhyoHakushiMeisai.GyoKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShisanhyoHakushiMeisai' にある列 'GyoKbn' の値は DBNull です。", e)
                 End Try
@@ -1063,10 +1063,10 @@ Partial Public Class CZaiShisanhyoHakushiMeisaiData
             End Set
         End Property
         
-        Public Property FusaiJunshisanKbn() As String
+        Public Property FusaiJunshisanKbn() As Integer
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShisanhyoHakushiMeisai.FusaiJunshisanKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiShisanhyoHakushiMeisai.FusaiJunshisanKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShisanhyoHakushiMeisai' にある列 'FusaiJunshisanKbn' の値は DBNull です。", e)
                 End Try
@@ -1087,10 +1087,10 @@ Partial Public Class CZaiShisanhyoHakushiMeisaiData
             End Set
         End Property
         
-        Public Property KamokuCode() As Integer
+        Public Property KamokuCode() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiShisanhyoHakushiMeisai.KamokuCodeColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShisanhyoHakushiMeisai.KamokuCodeColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShisanhyoHakushiMeisai' にある列 'KamokuCode' の値は DBNull です。", e)
                 End Try
@@ -1231,10 +1231,10 @@ Partial Public Class CZaiShisanhyoHakushiMeisaiData
             End Set
         End Property
         
-        Public Property KasenKbn() As String
+        Public Property KasenKbn() As Integer
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShisanhyoHakushiMeisai.KasenKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiShisanhyoHakushiMeisai.KasenKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShisanhyoHakushiMeisai' にある列 'KasenKbn' の値は DBNull です。", e)
                 End Try

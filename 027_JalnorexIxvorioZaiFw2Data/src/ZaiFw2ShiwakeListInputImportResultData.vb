@@ -49,6 +49,14 @@ Public Class ZaiFw2ShiwakeListInputImportResultData
 
         ''' <summary>異常終了</summary>
         AbnormalEnd
+
+        ''' <summary>取込後に完了（完了メッセージで「はい」）</summary>
+        Success = NormalEndAndFinish
+        ''' <summary>取込せず、または完了メッセージで「いいえ」（画面で続行）</summary>
+        Cancel = NormalEndAndContinue
+        ''' <summary>取込で例外・エラー</summary>
+        Errored = AbnormalEnd
+        Fail = AbnormalEnd
     End Enum
 
     ''' <summary>

@@ -248,6 +248,9 @@ Partial Public Class ZaiShKeisanHohoBetsuOutputCreateLogic : Inherits BusinessLo
         HonsokuKobetsu = 1
         HonsokuIkkatsu = 2
         Kani = 3
+        HonpyoHonsoku = 0
+        HonpyoKobetsu = 1
+        IkkatsuHirei = 2
     End Enum
 
     ''' <summary>

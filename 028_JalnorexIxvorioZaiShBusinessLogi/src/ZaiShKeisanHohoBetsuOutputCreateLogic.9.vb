@@ -28,7 +28,7 @@ Partial Public Class ZaiShKeisanHohoBetsuOutputCreateLogic
 
         ' 計算式配置(一括)-----------------------------------------------------------------------
 
-        Dim arrIndex2 As Integer = CalcKekkaIndex2.開始
+        Dim arrIndex2 As Integer = CalcKekkaIndex1.HonsokuIkkatsu
 
         'T_ShzV272ShinkokushoIppan行
         Dim v272ShinkokushoIppanRow As DataRow = shohizeiCalcInfoData.ShzV272ShinkokushoIppanDs.Tables(TableNameV272ShinkokushoIppan).Rows(0)

@@ -57,7 +57,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
             ' If several source rows share a rate category, only the first is used.
             Dim fItem As CZaiJigyoBunruiCalcKekkaInfo2Data.C_ZaiJigyoBunruiCalcKekkaInfo2Row = (
                 From item In sourceDt
-                Where item.ZeiritsuKubun = ZeiritsuKubunList(i)
+                Where item.ZeiritsuKbn = ZeiritsuKubunList(i)
                 ).FirstOrDefault
 
             'データがない場合は処理なし
@@ -199,7 +199,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
 
             Dim fItem As CZaiJigyoBunruiCalcKekkaInfo2Data.C_ZaiJigyoBunruiCalcKekkaInfo2Row = (
             From item In sourceDt
-            Where item.ZeiritsuKubun = ColumnZeiritsuPostFix10PerNoList(ii)
+            Where item.ZeiritsuKbn = ColumnZeiritsuPostFix10PerNoList(ii)
             ).FirstOrDefault
 
             'データがない場合は処理なし

@@ -102,7 +102,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
         '「原則計算による消費税額」および「各算出式による消費税額」のデータを取得する。
         '----------------------------------------------
         Dim dataRow As CZaiJigyoBunruiCalcKekkaInfo2Data.C_ZaiJigyoBunruiCalcKekkaInfo2Row = (From row As CZaiJigyoBunruiCalcKekkaInfo2Data.C_ZaiJigyoBunruiCalcKekkaInfo2Row In sourceDt _
-                                                 Where (row.GensokuKeisanZeigaku <> String.Empty)).FirstOrDefault()
+                                                 Where (Not IsDBNull(row.NGensokuKeisanZeigaku))).FirstOrDefault()
         '----------------------------------------------
 
         Dim kakeisanshikiNo As Integer = 0  '選択すべき計算式の番号

@@ -66,7 +66,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
 
             ' Only the first row for a code is used. If a code has no row, its figures and the
             ' flags of rows 1, 6 and 14 to 19 keep their existing values.
-            Dim FiteredDr = (From c In sourceDt Where c.ZeiritsuKubun = targetZeiritsuKubun).FirstOrDefault
+            Dim FiteredDr = (From c In sourceDt Where c.ZeiritsuKbn = targetZeiritsuKubun).FirstOrDefault
 
             If Not FiteredDr Is Nothing Then
 
@@ -138,7 +138,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
 
         ' This drops only rows that are 公益, are not 全額控除 and have code 4 or 5. Rows of every
         ' other code stay in, so the purchase sums below include them.
-        Dim OnePerDr = sourceDt.Where(Function(c) Not (c.KazeiKubun = "公益" AndAlso c.KazeiKubun2 <> "全額控除" AndAlso (c.ZeiritsuKubun = "4" OrElse c.ZeiritsuKubun = "5"))).ToList
+        Dim OnePerDr = sourceDt.Where(Function(c) Not (c.KazeiKubun = "公益" AndAlso c.KazeiKubun2 <> "全額控除" AndAlso (c.ZeiritsuKbn = "4" OrElse c.ZeiritsuKbn = "5"))).ToList
 
         Dim WkAdd As Decimal = 0
 
@@ -222,7 +222,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
             Dim targetZeiritsuKubun As String = ZeiritsuKubunList(i)
 
             ' Only the first row per code is used, and later duplicates are ignored.
-            Dim FiteredDr = (From c In sourceDt Where c.ZeiritsuKubun = targetZeiritsuKubun).FirstOrDefault
+            Dim FiteredDr = (From c In sourceDt Where c.ZeiritsuKbn = targetZeiritsuKubun).FirstOrDefault
 
             If Not FiteredDr Is Nothing Then
 

@@ -22,12 +22,12 @@ Partial Public Class ZaiShShohizeiCalcLogic
                             ByVal shohizeiUchiwakeInfo As CZaiShohizeiUchiwakeInfoData, ByVal zaiDivideJudgementDataRow As CZaiDivideJudgementData.C_ZaiDivideJudgementRow, _
                             ByVal zaiBasicInfoData As ZaiBasicInfoData)
 
-        Dim uchiwakeShukeiRows() = shohizeiUchiwakeShukeiInfo.C_ZaiShohizeiUchiwakeShukeiInfo.Select(joken)
+        Dim uchiwakeShukeiRows() As CZaiShohizeiUchiwakeShukeiInfoData.C_ZaiShohizeiUchiwakeShukeiInfoRow = shohizeiUchiwakeShukeiInfo.C_ZaiShohizeiUchiwakeShukeiInfo.Select(joken)
 
         For i As Integer = CInt(0) To uchiwakeShukeiRows.Length - 1
             ' Summary rows merge into one detail row per uchiwake ID, account, sub-account,
             ' account kind and rate. Only the first match is updated.
-            Dim shohizeiUchiwakeRows() = shohizeiUchiwakeInfo.C_ZaiShohizeiUchiwakeInfo. _
+            Dim shohizeiUchiwakeRows() As CZaiShohizeiUchiwakeInfoData.C_ZaiShohizeiUchiwakeInfoRow = shohizeiUchiwakeInfo.C_ZaiShohizeiUchiwakeInfo. _
                                             Select(String.Format("ShohizeiUchiwakeID = {0} AND KamokuNaibuID = {1} AND HojoNaibuID = {2} AND KamokuKbn = '{3}' AND ZeiritsuKbn = '{4}'", shohizeiUchiwakeID, uchiwakeShukeiRows(i).KamokuNaibuID, uchiwakeShukeiRows(i).HojoNaibuID, uchiwakeShukeiRows(i).KamokuKbn, uchiwakeShukeiRows(i).ZeiritsuKbn))
             Dim sIncreDecre As Integer
             ' Summary rows on the opposite debit/credit side from kariKashiKbn are negated, so
@@ -97,7 +97,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
                 shohizeiUchiwakeRow.ZeigaiTorihiki = uchiwakeShukeiRows(i).ZeigaiTorihiki * sIncreDecre
                 shohizeiUchiwakeInfo.C_ZaiShohizeiUchiwakeInfo.AddC_ZaiShohizeiUchiwakeInfoRow(shohizeiUchiwakeRow)
             Else
-                With shohizeiUchiwakeRows
+                With DirectCast(shohizeiUchiwakeRows, IList(Of CZaiShohizeiUchiwakeInfoData.C_ZaiShohizeiUchiwakeInfoRow))
                     .Item(0).ZeinukiTorihikiKingaku += uchiwakeShukeiRows(i).ZeinukiTorihikiKingaku * sIncreDecre
                     .Item(0).ZeinukiTorihikiShohizei += uchiwakeShukeiRows(i).ZeinukiTorihikiShohizei * sIncreDecre
 
@@ -157,7 +157,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
         Dim sumCaseASyohizeigaku As Decimal = 0
 
         ' Only GyoKbn 1 rows are totalled, so the footer must be built after those rows exist.
-        Dim shohizeiUchiwakeRows() = shohizeiUchiwakeInfo.C_ZaiShohizeiUchiwakeInfo. _
+        Dim shohizeiUchiwakeRows() As CZaiShohizeiUchiwakeInfoData.C_ZaiShohizeiUchiwakeInfoRow = shohizeiUchiwakeInfo.C_ZaiShohizeiUchiwakeInfo. _
                                             Select(String.Format("ShohizeiUchiwakeID = {0} AND GyoKbn = 1", shohizeiUchiwakeID))
         If shohizeiUchiwakeRows.Length <> 0 Then
             For i As Integer = CInt(0) To shohizeiUchiwakeRows.Length - 1
@@ -256,7 +256,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
             ' but their amount columns stay unset.
             If 8 <= listZeiritsu(sZeiritsuKbn) Then
                 '標準税率（行）
-                Dim shohizeiUchiwakeRows() = shohizeiUchiwakeInfo.C_ZaiShohizeiUchiwakeInfo. _
+                Dim shohizeiUchiwakeRows() As CZaiShohizeiUchiwakeInfoData.C_ZaiShohizeiUchiwakeInfoRow = shohizeiUchiwakeInfo.C_ZaiShohizeiUchiwakeInfo. _
                 Select(String.Format("ShohizeiUchiwakeID = {0} AND GyoKbn = 1 AND ZeiritsuKbn = '{1}'", uchiwakeID, sZeiritsuKbn))
                 ' When no matching GyoKbn 1 row exists, an existing row keeps its previous
                 ' values in the two named columns.

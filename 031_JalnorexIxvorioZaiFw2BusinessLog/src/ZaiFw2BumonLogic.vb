@@ -29,6 +29,67 @@ Public Class ZaiFw2BumonLogic
         Return result
     End Function
 
+    ''' <summary>
+    ''' 指定した部門の人数・面積（M_ZaiBumonNinzuMenseki）。人数・面積は最下位（部門レベル "0"）の部門にだけ
+    ''' 入力されるため、配下を持つ部門は配下の最下位部門の値を設定区分・月ごとに合計した行を、その部門の
+    ''' 部門内部IDで返す。登録されていない部門、重ねて指定された部門は行を返さない。
+    ''' </summary>
+    ''' <param name="userContext">ユーザーコンテキスト</param>
+    ''' <param name="bumonNaibuID">部門内部IDの配列</param>
+    Public Function GetBumonNinzuInfo(ByVal userContext As UserContextData, ByVal bumonNaibuID() As Integer) As ZaiBumonNinzuMensekiData
+        Dim all As ZaiBumonNinzuMensekiData = DirectCast(New ZaiBumonNinzuMensekiDac().SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID), ZaiBumonNinzuMensekiData)
+        Dim bumon As CmmZaiKomonsakiBumonInfoData = DirectCast(New CmmZaiKomonsakiBumonInfoDac().SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID), CmmZaiKomonsakiBumonInfoData)
+        Dim result As New ZaiBumonNinzuMensekiData
+        result.EnforceConstraints = False
+
+        If bumonNaibuID Is Nothing Then Return result
+        Dim done As New List(Of Integer)
+        For Each id As Integer In bumonNaibuID
+            If done.Contains(id) Then Continue For
+            done.Add(id)
+            Dim found() As DataRow = bumon.M_CmmZaiKomonsakiBumonInfo.Select("BumonNaibuID = " & id)
+            If found.Length = 0 Then Continue For
+
+            If "0".Equals(Convert.ToString(found(0)("BumonLevel"))) Then
+                For Each row As DataRow In all.M_ZaiBumonNinzuMenseki.Select("BumonNaibuID = " & id, "SetteiKbn")
+                    result.M_ZaiBumonNinzuMenseki.ImportRow(row)
+                Next
+                Continue For
+            End If
+
+            '配下の最下位部門を設定区分ごとに合計する
+            For Each child As CmmZaiKomonsakiBumonInfoData.M_CmmZaiKomonsakiBumonInfoRow In GetChildBumon(userContext, id, "0").M_CmmZaiKomonsakiBumonInfo
+                For Each row As DataRow In all.M_ZaiBumonNinzuMenseki.Select("BumonNaibuID = " & child.BumonNaibuID)
+                    Dim sums() As DataRow = result.M_ZaiBumonNinzuMenseki.Select("BumonNaibuID = " & id & " AND SetteiKbn = '" & Convert.ToString(row("SetteiKbn")).Replace("'", "''") & "'")
+                    Dim sum As DataRow
+                    If sums.Length = 0 Then
+                        sum = result.M_ZaiBumonNinzuMenseki.NewRow()
+                        sum("JimushoID") = row("JimushoID")
+                        sum("NaibuID") = row("NaibuID")
+                        sum("BumonNaibuID") = id
+                        sum("SetteiKbn") = row("SetteiKbn")
+                        sum("BumonLevel") = found(0)("BumonLevel")
+                        sum("KyotsuhiBumon") = found(0)("KyotsuhiBumon")
+                        result.M_ZaiBumonNinzuMenseki.Rows.Add(sum)
+                    Else
+                        sum = sums(0)
+                    End If
+                    For tsuki As Integer = 1 To 13
+                        Dim col As String = "Tsuki" & tsuki
+                        If row.IsNull(col) Then Continue For
+                        If sum.IsNull(col) Then
+                            sum(col) = row(col)
+                        Else
+                            sum(col) = CInt(sum(col)) + CInt(row(col))
+                        End If
+                    Next
+                Next
+            Next
+        Next
+
+        Return result
+    End Function
+
     ''' <summary>部門自身か、親部門をたどって bumonNaibuID に着くか（循環していれば False）</summary>
     Private Shared Function IsUnder(ByVal all As CmmZaiKomonsakiBumonInfoData, ByVal row As CmmZaiKomonsakiBumonInfoData.M_CmmZaiKomonsakiBumonInfoRow, ByVal bumonNaibuID As Integer) As Boolean
         Dim current As DataRow = row

@@ -620,7 +620,7 @@ Public Class ZaiKsCSVKessanshoBusinessLogic
 
     Private Function CheckPermitChr(value As String, Optional isUnCheckCRLF As Boolean = False) As String
         Dim result As New StringBuilder
-        For Each chr In value.ToCharArray
+        For Each chr As Char In value.ToCharArray
             If PermitChr.PermitChr.Contains(chr) = False AndAlso PermitChr.KanaCheckRegex.IsMatch(chr) = False Then
                 ' 未チェックの場合は改行コードは存在チェックしない
                 If isUnCheckCRLF = False OrElse (isUnCheckCRLF AndAlso PermitChr.ControlChr.Contains(chr) = False) Then

@@ -447,8 +447,8 @@ hozon:
         If curJishikanshuRows.Length <> 0 Then
             ' Only the first matching row counts. With no match the denominator is 0, and
             ' CalcKoseihi then returns "    0".
-            curhizogenka = curJishikanshuRows(0).TokiZandaka * If(curJishikanshuRows(0).SeifuKbn = ZaiKsConst.SeiFuKbn.Minus.ToString, -1, 1)
-            zenkihizogenka = curJishikanshuRows(0).ZenkiZandaka * If(curJishikanshuRows(0).SeifuKbn = ZaiKsConst.SeiFuKbn.Minus.ToString, -1, 1)
+            curhizogenka = curJishikanshuRows(0).TokiZandaka * If(curJishikanshuRows(0).SeifuKbn = ZaiKsConst.SeiFuKbn.M.ToString, -1, 1)
+            zenkihizogenka = curJishikanshuRows(0).ZenkiZandaka * If(curJishikanshuRows(0).SeifuKbn = ZaiKsConst.SeiFuKbn.M.ToString, -1, 1)
         Else
             curhizogenka = 0
             zenkihizogenka = 0
@@ -457,8 +457,8 @@ hozon:
         Dim prvJishikanshuRows() As CZaiKessanshoZandakaData.C_ZaiKessanshoZandakaRow
         prvJishikanshuRows = DirectCast(zaiKessanshoHikakuData.C_ZaiKessanshoZandaka.Select(String.Format("InyoKamokuKbn = {0} AND YosoKbn = {1}", CStr(1), prvJishikanshu)), CZaiKessanshoZandakaData.C_ZaiKessanshoZandakaRow())
         If prvJishikanshuRows.Length <> 0 Then
-            prvsyueki = prvJishikanshuRows(0).TokiZandaka * If(prvJishikanshuRows(0).SeifuKbn = ZaiKsConst.SeiFuKbn.Minus.ToString, -1, 1)
-            zenkisyueki = prvJishikanshuRows(0).ZenkiZandaka * If(prvJishikanshuRows(0).SeifuKbn = ZaiKsConst.SeiFuKbn.Minus.ToString, -1, 1)
+            prvsyueki = prvJishikanshuRows(0).TokiZandaka * If(prvJishikanshuRows(0).SeifuKbn = ZaiKsConst.SeiFuKbn.M.ToString, -1, 1)
+            zenkisyueki = prvJishikanshuRows(0).ZenkiZandaka * If(prvJishikanshuRows(0).SeifuKbn = ZaiKsConst.SeiFuKbn.M.ToString, -1, 1)
         Else
             prvsyueki = 0
             zenkisyueki = 0
@@ -467,8 +467,8 @@ hozon:
         Dim sagakuJishikanshuRows() As CZaiKessanshoZandakaData.C_ZaiKessanshoZandakaRow
         sagakuJishikanshuRows = DirectCast(zaiKessanshoHikakuData.C_ZaiKessanshoZandaka.Select(String.Format("InyoKamokuKbn = {0} AND YosoKbn = {1}", CStr(1), sagakuYososhikibetsuId)), CZaiKessanshoZandakaData.C_ZaiKessanshoZandakaRow())
         If sagakuJishikanshuRows.Length <> 0 Then
-            sagaku = sagakuJishikanshuRows(0).TokiZandaka * If(sagakuJishikanshuRows(0).SeifuKbn = ZaiKsConst.SeiFuKbn.Minus.ToString, -1, 1)
-            zenkisagaku = sagakuJishikanshuRows(0).ZenkiZandaka * If(sagakuJishikanshuRows(0).SeifuKbn = ZaiKsConst.SeiFuKbn.Minus.ToString, -1, 1)
+            sagaku = sagakuJishikanshuRows(0).TokiZandaka * If(sagakuJishikanshuRows(0).SeifuKbn = ZaiKsConst.SeiFuKbn.M.ToString, -1, 1)
+            zenkisagaku = sagakuJishikanshuRows(0).ZenkiZandaka * If(sagakuJishikanshuRows(0).SeifuKbn = ZaiKsConst.SeiFuKbn.M.ToString, -1, 1)
         Else
             sagaku = 0
             zenkisagaku = 0
@@ -484,7 +484,7 @@ hozon:
         For Each zaiKessanshoHikakuRow As CZaiKessanshoZandakaData.C_ZaiKessanshoZandakaRow In zaiKessanshoHikakuData.C_ZaiKessanshoZandaka
 
             '正副表区分が副の場合
-            If zaiKessanshoHikakuRow.SeifuKbn.Equals(ZaiKsConst.SeiFuKbn.Minus.ToString) Then
+            If zaiKessanshoHikakuRow.SeifuKbn.Equals(ZaiKsConst.SeiFuKbn.M.ToString) Then
                 If Not zaiKessanshoHikakuRow.IsZandakaNull Then
                     zaiKessanshoHikakuRow.Zandaka *= -1   '芋算記号の逆をかける
                 End If

@@ -229,7 +229,7 @@ Partial Public Class ZaiKsCreateChukanKessanBusinessLogic
         For Each resultRow As CZaiKessanshoZandakaData.C_ZaiKessanshoZandakaRow In dt
             '正負区分が正負入替の場合、正負反転を行う
             ' 借方の場合、残高を反転(借方の割賦売上対応)
-            If resultRow.SeifuKbn.Equals(ZaiKsConst.SeiFuKbn.SeiFuNyutai.ToString()) Then
+            If resultRow.SeifuKbn.Equals(ZaiKsConst.SeiFuKbn.M.ToString()) Then
                 If Not resultRow.IsZandakaNull Then
                     resultRow.Zandaka *= -1
                 End If

@@ -461,13 +461,13 @@ Partial Public Class ZaiKsCreateChukanKessanBusinessLogic
         ' When KingakuHaichiKbn is not "L", "C" or "R", nothing is written.
         If KingakuHaichiKbn = "L" Then
             If destinationRow.IsZandakaLNull Then
-                If sourceRow.SeifuKbn.Equals(ZaiKsConst.SeiFuKbn.Seifu.ToString) Then
+                If sourceRow.SeifuKbn.Equals(ZaiKsConst.SeiFuKbn.M.ToString) Then
                     destinationRow.ZandakaL = sourceRow.Zandaka * Decimal.MinusOne
                 Else
                     destinationRow.ZandakaL = sourceRow.Zandaka
                 End If
             Else
-                If sourceRow.SeifuKbn.Equals(ZaiKsConst.SeiFuKbn.Seifu.ToString) Then
+                If sourceRow.SeifuKbn.Equals(ZaiKsConst.SeiFuKbn.M.ToString) Then
                     destinationRow.ZandakaL += sourceRow.Zandaka * Decimal.MinusOne
                 Else
                     destinationRow.ZandakaL += sourceRow.Zandaka
@@ -475,13 +475,13 @@ Partial Public Class ZaiKsCreateChukanKessanBusinessLogic
             End If
         ElseIf KingakuHaichiKbn = "C" Then
             If destinationRow.IsZandakaCNull Then
-                If sourceRow.SeifuKbn.Equals(ZaiKsConst.SeiFuKbn.Seifu.ToString) Then
+                If sourceRow.SeifuKbn.Equals(ZaiKsConst.SeiFuKbn.M.ToString) Then
                     destinationRow.ZandakaC = sourceRow.Zandaka * Decimal.MinusOne
                 Else
                     destinationRow.ZandakaC = sourceRow.Zandaka
                 End If
             Else
-                If sourceRow.SeifuKbn.Equals(ZaiKsConst.SeiFuKbn.Seifu.ToString) Then
+                If sourceRow.SeifuKbn.Equals(ZaiKsConst.SeiFuKbn.M.ToString) Then
                     destinationRow.ZandakaC += sourceRow.Zandaka * Decimal.MinusOne
                 Else
                     destinationRow.ZandakaC += sourceRow.Zandaka
@@ -489,13 +489,13 @@ Partial Public Class ZaiKsCreateChukanKessanBusinessLogic
             End If
         ElseIf KingakuHaichiKbn = "R" Then
             If destinationRow.IsZandakaRNull Then
-                If sourceRow.SeifuKbn.Equals(ZaiKsConst.SeiFuKbn.Seifu.ToString) Then
+                If sourceRow.SeifuKbn.Equals(ZaiKsConst.SeiFuKbn.M.ToString) Then
                     destinationRow.ZandakaR = sourceRow.Zandaka * Decimal.MinusOne
                 Else
                     destinationRow.ZandakaR = sourceRow.Zandaka
                 End If
             Else
-                If sourceRow.SeifuKbn.Equals(ZaiKsConst.SeiFuKbn.Seifu.ToString) Then
+                If sourceRow.SeifuKbn.Equals(ZaiKsConst.SeiFuKbn.M.ToString) Then
                     destinationRow.ZandakaR += sourceRow.Zandaka * Decimal.MinusOne
                 Else
                     destinationRow.ZandakaR += sourceRow.Zandaka

@@ -116,8 +116,8 @@ Partial Public Class ZaiKsCreateChukanKessanBusinessLogic
 					'集計科目の符号を取得
 					Dim kamokuFugo As String = drKamoku.TotalSeifuKbn
 					Dim kamokuZandaka As Decimal = Me.GetKamokuKessanAriZandaka(drKamoku, outputTsukisu)
-					' TotalSeifuKbn is compared with the name of the Mainasu member.
-					If kamokuFugo.Equals(ZaiKsConst.SeiFuKbn.Mainasu.ToString()) Then
+					' TotalSeifuKbn is compared with the name of the M (minus) member.
+					If kamokuFugo.Equals(ZaiKsConst.SeiFuKbn.M.ToString()) Then
 						' A minus-signed account is subtracted: a balance of 500 adds -500 to
 						' its subtotal. If several subtotal rows share that GokeiNaibuID, each
 						' receives the full amount.
@@ -147,7 +147,7 @@ Partial Public Class ZaiKsCreateChukanKessanBusinessLogic
 				If drGokeis.Length > 0 Then
 					Dim gokeiFugo As String = drGokei.SeifuKbn
 					Dim gokeiZandaka As Decimal = Me.GetGokeiKessanAriZandaka(drGokei, outputTsukisu)
-					If gokeiFugo.Equals(ZaiKsConst.SeiFuKbn.Mainasu) Then
+					If gokeiFugo.Equals(ZaiKsConst.SeiFuKbn.M.ToString()) Then
 						gokeiZandaka *= -1
 					End If
 					Dim drGokei2 As CZaiGokeiKamokuZandakaExData.C_ZaiGokeiKamokuZandakaExRow

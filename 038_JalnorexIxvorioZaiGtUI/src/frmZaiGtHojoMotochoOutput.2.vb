@@ -69,7 +69,7 @@ Partial Public Class frmZaiGtHojoMotochoOutput
     ''' Valid indexes are 1 to 10 and anything else returns Nothing, so a caller looping past 10
     ''' gets a NullReferenceException. Being Default, this can also be reached as Me(i).
     ''' </summary>
-    Private Default ReadOnly Property UclKamokuHojoCode(ByVal i As Integer) As Fw.UI.ZaiFwKamokuHojoIDTextEditor
+    Friend Default ReadOnly Property UclKamokuHojoCode(ByVal i As Integer) As Fw.UI.ZaiFwKamokuHojoIDTextEditor
         Get
             Select Case i
                 Case 1 : Return uclKamokuHojoCode1

@@ -249,6 +249,39 @@ Partial Public Class frmZaiGtMotochoOutput
 #Region "フォームイベント"
 
     ''' <summary>
+    ''' フォームロード時処理
+    ''' </summary>
+    Private Sub frmZaiGtMotochoOutput_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        Try
+            reportListMaster = m_ReportList.Copy()
+
+            isEnableR03License = ZaiFwUIUtil.GetCmmOptionLicense(Me.UserContext, "VerR03") = FwkConst.OptionLicenceKbn.Use
+
+            m_BasicInfoData = New Zai.Fw.UI.ServiceGateway.ZaiFwBasicInfoLogicGW().GetBasicInfoData(Me.UserContext)
+
+            SetRadioButtonEnabled(True)
+            SetChohyoName()
+
+            chkDuplexBackPageBreak.Visible = optAutoDuplex.Visible
+            chkDuplexBackPageBreak.Enabled = optAutoDuplex.Checked
+            SetDuplexVisible()
+
+            '処理科目補助の中の科目・補助コード
+            uclShoriKamokuCode = DirectCast(uclShoriKamokuHojoCode.Controls(1), ZaiFwKamokuIDTextEditor)
+            uclShoriHojoCode = DirectCast(uclShoriKamokuHojoCode.Controls(0), ZaiFwHojoIDTextEditor)
+
+            InitForm()
+
+            '期首残高は SetKaishiZandaka が待ち合わせる
+            thread = New System.Threading.Thread(AddressOf GetZandakaData)
+            thread.Start()
+
+        Catch ex As Exception
+            UIUtil.ShowErrorMessage("画面を読み込む時に例外が発生しました。", ex)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' フォームクローズイベント処理
     ''' </summary>
     ''' <param name="sender"></param>

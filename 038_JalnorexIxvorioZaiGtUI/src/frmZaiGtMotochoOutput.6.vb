@@ -167,8 +167,7 @@ Partial Public Class frmZaiGtMotochoOutput
         Try
             'DBの抽出期間(Year)が4桁年度じゃないので調整
             System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("ja-JP", False)
-            ' Both cultures stay set to ja-JP on this thread after the method returns, so later
-            ' formatting on the UI thread uses them too.
+            ' It runs on the thread that Load starts, so both cultures are set for that thread.
             System.Threading.Thread.CurrentThread.CurrentUICulture = New System.Globalization.CultureInfo("ja-JP", False)
 
             Dim logic As New Zai.Fw2.UI.ServiceGateway.ZaiFw2ZandakaLogicGW

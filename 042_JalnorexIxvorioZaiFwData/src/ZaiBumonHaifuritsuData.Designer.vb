@@ -445,6 +445,12 @@ Partial Public Class ZaiBumonHaifuritsuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByJimushoIDNaibuIDBumonNaibuIDKamokuNaibuIDHaihusakiBumonNaibuID(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal BumonNaibuID As Integer, ByVal KamokuNaibuID As Integer, ByVal HaihusakiBumonNaibuID As Integer) As M_ZaiBumonHaifuritsuRow
+            Return CType(Me.Rows.Find(New Object() {JimushoID, NaibuID, BumonNaibuID, KamokuNaibuID, HaihusakiBumonNaibuID}),M_ZaiBumonHaifuritsuRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As M_ZaiBumonHaifuritsuDataTable = CType(MyBase.Clone,M_ZaiBumonHaifuritsuDataTable)
             cln.InitVars
@@ -492,6 +498,12 @@ Partial Public Class ZaiBumonHaifuritsuData
             MyBase.Columns.Add(Me.columnLastUpdateTime)
             Me.columnHaifuritsu = New Global.System.Data.DataColumn("Haifuritsu", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHaifuritsu)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnJimushoID, Me.columnNaibuID, Me.columnBumonNaibuID, Me.columnKamokuNaibuID, Me.columnHaihusakiBumonNaibuID}, true))
+            Me.columnJimushoID.AllowDBNull = false
+            Me.columnNaibuID.AllowDBNull = false
+            Me.columnBumonNaibuID.AllowDBNull = false
+            Me.columnKamokuNaibuID.AllowDBNull = false
+            Me.columnHaihusakiBumonNaibuID.AllowDBNull = false
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -645,11 +657,7 @@ Partial Public Class ZaiBumonHaifuritsuData
         
         Public Property JimushoID() As String
             Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiBumonHaifuritsu.JimushoIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiBumonHaifuritsu' にある列 'JimushoID' の値は DBNull です。", e)
-                End Try
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiBumonHaifuritsu.JimushoIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_ZaiBumonHaifuritsu.JimushoIDColumn.ColumnName) = value
@@ -669,11 +677,7 @@ Partial Public Class ZaiBumonHaifuritsuData
         
         Public Property NaibuID() As Integer
             Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonHaifuritsu.NaibuIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiBumonHaifuritsu' にある列 'NaibuID' の値は DBNull です。", e)
-                End Try
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonHaifuritsu.NaibuIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_ZaiBumonHaifuritsu.NaibuIDColumn.ColumnName) = value
@@ -693,11 +697,7 @@ Partial Public Class ZaiBumonHaifuritsuData
         
         Public Property BumonNaibuID() As Integer
             Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonHaifuritsu.BumonNaibuIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiBumonHaifuritsu' にある列 'BumonNaibuID' の値は DBNull です。", e)
-                End Try
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonHaifuritsu.BumonNaibuIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_ZaiBumonHaifuritsu.BumonNaibuIDColumn.ColumnName) = value
@@ -717,11 +717,7 @@ Partial Public Class ZaiBumonHaifuritsuData
         
         Public Property KamokuNaibuID() As Integer
             Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonHaifuritsu.KamokuNaibuIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiBumonHaifuritsu' にある列 'KamokuNaibuID' の値は DBNull です。", e)
-                End Try
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonHaifuritsu.KamokuNaibuIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_ZaiBumonHaifuritsu.KamokuNaibuIDColumn.ColumnName) = value
@@ -741,11 +737,7 @@ Partial Public Class ZaiBumonHaifuritsuData
         
         Public Property HaihusakiBumonNaibuID() As Integer
             Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonHaifuritsu.HaihusakiBumonNaibuIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiBumonHaifuritsu' にある列 'HaihusakiBumonNaibuID' の値は DBNull です。", e)
-                End Try
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonHaifuritsu.HaihusakiBumonNaibuIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_ZaiBumonHaifuritsu.HaihusakiBumonNaibuIDColumn.ColumnName) = value
@@ -847,66 +839,6 @@ Partial Public Class ZaiBumonHaifuritsuData
                 Me(Me.tableM_ZaiBumonHaifuritsu.HaifuritsuColumn.ColumnName) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsJimushoIDNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiBumonHaifuritsu.JimushoIDColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetJimushoIDNull()
-            Me(Me.tableM_ZaiBumonHaifuritsu.JimushoIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsNaibuIDNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiBumonHaifuritsu.NaibuIDColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetNaibuIDNull()
-            Me(Me.tableM_ZaiBumonHaifuritsu.NaibuIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsBumonNaibuIDNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiBumonHaifuritsu.BumonNaibuIDColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetBumonNaibuIDNull()
-            Me(Me.tableM_ZaiBumonHaifuritsu.BumonNaibuIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsKamokuNaibuIDNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiBumonHaifuritsu.KamokuNaibuIDColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetKamokuNaibuIDNull()
-            Me(Me.tableM_ZaiBumonHaifuritsu.KamokuNaibuIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsHaihusakiBumonNaibuIDNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiBumonHaifuritsu.HaihusakiBumonNaibuIDColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetHaihusakiBumonNaibuIDNull()
-            Me(Me.tableM_ZaiBumonHaifuritsu.HaihusakiBumonNaibuIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

@@ -293,6 +293,10 @@ Partial Public Class ZaiCFChoseiKamokuInyoSetteiData
         
         Private columnKamokuTaikeiID As Global.System.Data.DataColumn
         
+        Private columnHojoNaibuID As Global.System.Data.DataColumn
+        
+        Private columnInyoKbn As Global.System.Data.DataColumn
+        
         Private columnRowVersion As Global.System.Data.DataColumn
         
         Private columnLastUpdateUserID As Global.System.Data.DataColumn
@@ -416,6 +420,22 @@ Partial Public Class ZaiCFChoseiKamokuInyoSetteiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HojoNaibuIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHojoNaibuID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property InyoKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInyoKbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property RowVersionColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnRowVersion
@@ -475,9 +495,9 @@ Partial Public Class ZaiCFChoseiKamokuInyoSetteiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiCFChoseiKamokuInyoSetteiRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal ShosaiChoseiInputKbn As String, ByVal ShikibetsuKamokuNaibuID As Integer, ByVal KagenKbn As String, ByVal ChoseiInputKbn As String, ByVal ChoseiKamokuNaibuID As Integer, ByVal Renban As Integer, ByVal ShikibetsuKamokuKbn As String, ByVal KamokuTaikeiID As Integer, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiCFChoseiKamokuInyoSetteiRow
+        Public Overloads Function AddM_ZaiCFChoseiKamokuInyoSetteiRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal ShosaiChoseiInputKbn As String, ByVal ShikibetsuKamokuNaibuID As Integer, ByVal KagenKbn As String, ByVal ChoseiInputKbn As String, ByVal ChoseiKamokuNaibuID As Integer, ByVal Renban As Integer, ByVal ShikibetsuKamokuKbn As String, ByVal KamokuTaikeiID As Integer, ByVal HojoNaibuID As Integer, ByVal InyoKbn As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiCFChoseiKamokuInyoSetteiRow
             Dim rowM_ZaiCFChoseiKamokuInyoSetteiRow As M_ZaiCFChoseiKamokuInyoSetteiRow = CType(Me.NewRow,M_ZaiCFChoseiKamokuInyoSetteiRow)
-            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, ShosaiChoseiInputKbn, ShikibetsuKamokuNaibuID, KagenKbn, ChoseiInputKbn, ChoseiKamokuNaibuID, Renban, ShikibetsuKamokuKbn, KamokuTaikeiID, RowVersion, LastUpdateUserID, LastUpdateTime}
+            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, ShosaiChoseiInputKbn, ShikibetsuKamokuNaibuID, KagenKbn, ChoseiInputKbn, ChoseiKamokuNaibuID, Renban, ShikibetsuKamokuKbn, KamokuTaikeiID, HojoNaibuID, InyoKbn, RowVersion, LastUpdateUserID, LastUpdateTime}
             rowM_ZaiCFChoseiKamokuInyoSetteiRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowM_ZaiCFChoseiKamokuInyoSetteiRow)
             Return rowM_ZaiCFChoseiKamokuInyoSetteiRow
@@ -510,6 +530,8 @@ Partial Public Class ZaiCFChoseiKamokuInyoSetteiData
             Me.columnRenban = MyBase.Columns("Renban")
             Me.columnShikibetsuKamokuKbn = MyBase.Columns("ShikibetsuKamokuKbn")
             Me.columnKamokuTaikeiID = MyBase.Columns("KamokuTaikeiID")
+            Me.columnHojoNaibuID = MyBase.Columns("HojoNaibuID")
+            Me.columnInyoKbn = MyBase.Columns("InyoKbn")
             Me.columnRowVersion = MyBase.Columns("RowVersion")
             Me.columnLastUpdateUserID = MyBase.Columns("LastUpdateUserID")
             Me.columnLastUpdateTime = MyBase.Columns("LastUpdateTime")
@@ -538,6 +560,10 @@ Partial Public Class ZaiCFChoseiKamokuInyoSetteiData
             MyBase.Columns.Add(Me.columnShikibetsuKamokuKbn)
             Me.columnKamokuTaikeiID = New Global.System.Data.DataColumn("KamokuTaikeiID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamokuTaikeiID)
+            Me.columnHojoNaibuID = New Global.System.Data.DataColumn("HojoNaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHojoNaibuID)
+            Me.columnInyoKbn = New Global.System.Data.DataColumn("InyoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInyoKbn)
             Me.columnRowVersion = New Global.System.Data.DataColumn("RowVersion", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRowVersion)
             Me.columnLastUpdateUserID = New Global.System.Data.DataColumn("LastUpdateUserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -926,6 +952,54 @@ Partial Public Class ZaiCFChoseiKamokuInyoSetteiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHojoNaibuID() As Object
+            Get
+                Return Me(Me.tableM_ZaiCFChoseiKamokuInyoSettei.HojoNaibuIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiCFChoseiKamokuInyoSettei.HojoNaibuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HojoNaibuID() As Integer
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiCFChoseiKamokuInyoSettei.HojoNaibuIDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiCFChoseiKamokuInyoSettei' にある列 'HojoNaibuID' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiCFChoseiKamokuInyoSettei.HojoNaibuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NInyoKbn() As Object
+            Get
+                Return Me(Me.tableM_ZaiCFChoseiKamokuInyoSettei.InyoKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiCFChoseiKamokuInyoSettei.InyoKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property InyoKbn() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiCFChoseiKamokuInyoSettei.InyoKbnColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiCFChoseiKamokuInyoSettei' にある列 'InyoKbn' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiCFChoseiKamokuInyoSettei.InyoKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NRowVersion() As Object
             Get
                 Return Me(Me.tableM_ZaiCFChoseiKamokuInyoSettei.RowVersionColumn.ColumnName)
@@ -1114,6 +1188,30 @@ Partial Public Class ZaiCFChoseiKamokuInyoSetteiData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetKamokuTaikeiIDNull()
             Me(Me.tableM_ZaiCFChoseiKamokuInyoSettei.KamokuTaikeiIDColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHojoNaibuIDNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiCFChoseiKamokuInyoSettei.HojoNaibuIDColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHojoNaibuIDNull()
+            Me(Me.tableM_ZaiCFChoseiKamokuInyoSettei.HojoNaibuIDColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsInyoKbnNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiCFChoseiKamokuInyoSettei.InyoKbnColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetInyoKbnNull()
+            Me(Me.tableM_ZaiCFChoseiKamokuInyoSettei.InyoKbnColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

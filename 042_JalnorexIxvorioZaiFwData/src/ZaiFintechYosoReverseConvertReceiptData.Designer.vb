@@ -277,6 +277,8 @@ Partial Public Class ZaiFintechYosoReverseConvertReceiptData
         
         Private columnNaibuID As Global.System.Data.DataColumn
         
+        Private columnYosoKbn As Global.System.Data.DataColumn
+        
         Private columnReceiptYoso As Global.System.Data.DataColumn
         
         Private columnRowVersion As Global.System.Data.DataColumn
@@ -333,6 +335,14 @@ Partial Public Class ZaiFintechYosoReverseConvertReceiptData
         Public ReadOnly Property NaibuIDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnNaibuID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property YosoKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnYosoKbn
             End Get
         End Property
         
@@ -405,12 +415,18 @@ Partial Public Class ZaiFintechYosoReverseConvertReceiptData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiFintechYosoReverseConvertReceiptRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal ReceiptYoso As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiFintechYosoReverseConvertReceiptRow
+        Public Overloads Function AddM_ZaiFintechYosoReverseConvertReceiptRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal YosoKbn As String, ByVal ReceiptYoso As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiFintechYosoReverseConvertReceiptRow
             Dim rowM_ZaiFintechYosoReverseConvertReceiptRow As M_ZaiFintechYosoReverseConvertReceiptRow = CType(Me.NewRow,M_ZaiFintechYosoReverseConvertReceiptRow)
-            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, ReceiptYoso, RowVersion, LastUpdateUserID, LastUpdateTime}
+            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, YosoKbn, ReceiptYoso, RowVersion, LastUpdateUserID, LastUpdateTime}
             rowM_ZaiFintechYosoReverseConvertReceiptRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowM_ZaiFintechYosoReverseConvertReceiptRow)
             Return rowM_ZaiFintechYosoReverseConvertReceiptRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByJimushoIDYosoKbn(ByVal JimushoID As String, ByVal YosoKbn As String) As M_ZaiFintechYosoReverseConvertReceiptRow
+            Return CType(Me.Rows.Find(New Object() {JimushoID, YosoKbn}),M_ZaiFintechYosoReverseConvertReceiptRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -432,6 +448,7 @@ Partial Public Class ZaiFintechYosoReverseConvertReceiptData
         Friend Sub InitVars()
             Me.columnJimushoID = MyBase.Columns("JimushoID")
             Me.columnNaibuID = MyBase.Columns("NaibuID")
+            Me.columnYosoKbn = MyBase.Columns("YosoKbn")
             Me.columnReceiptYoso = MyBase.Columns("ReceiptYoso")
             Me.columnRowVersion = MyBase.Columns("RowVersion")
             Me.columnLastUpdateUserID = MyBase.Columns("LastUpdateUserID")
@@ -445,6 +462,8 @@ Partial Public Class ZaiFintechYosoReverseConvertReceiptData
             MyBase.Columns.Add(Me.columnJimushoID)
             Me.columnNaibuID = New Global.System.Data.DataColumn("NaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNaibuID)
+            Me.columnYosoKbn = New Global.System.Data.DataColumn("YosoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnYosoKbn)
             Me.columnReceiptYoso = New Global.System.Data.DataColumn("ReceiptYoso", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnReceiptYoso)
             Me.columnRowVersion = New Global.System.Data.DataColumn("RowVersion", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
@@ -453,6 +472,9 @@ Partial Public Class ZaiFintechYosoReverseConvertReceiptData
             MyBase.Columns.Add(Me.columnLastUpdateUserID)
             Me.columnLastUpdateTime = New Global.System.Data.DataColumn("LastUpdateTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLastUpdateTime)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnJimushoID, Me.columnYosoKbn}, true))
+            Me.columnJimushoID.AllowDBNull = false
+            Me.columnYosoKbn.AllowDBNull = false
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -606,11 +628,7 @@ Partial Public Class ZaiFintechYosoReverseConvertReceiptData
         
         Public Property JimushoID() As String
             Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiFintechYosoReverseConvertReceipt.JimushoIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiFintechYosoReverseConvertReceipt' にある列 'JimushoID' の値は DBNull です。", e)
-                End Try
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiFintechYosoReverseConvertReceipt.JimushoIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_ZaiFintechYosoReverseConvertReceipt.JimushoIDColumn.ColumnName) = value
@@ -638,6 +656,26 @@ Partial Public Class ZaiFintechYosoReverseConvertReceiptData
             End Get
             Set
                 Me(Me.tableM_ZaiFintechYosoReverseConvertReceipt.NaibuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NYosoKbn() As Object
+            Get
+                Return Me(Me.tableM_ZaiFintechYosoReverseConvertReceipt.YosoKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiFintechYosoReverseConvertReceipt.YosoKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property YosoKbn() As String
+            Get
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiFintechYosoReverseConvertReceipt.YosoKbnColumn.ColumnName))
+            End Get
+            Set
+                Me(Me.tableM_ZaiFintechYosoReverseConvertReceipt.YosoKbnColumn.ColumnName) = value
             End Set
         End Property
         
@@ -736,18 +774,6 @@ Partial Public Class ZaiFintechYosoReverseConvertReceiptData
                 Me(Me.tableM_ZaiFintechYosoReverseConvertReceipt.LastUpdateTimeColumn.ColumnName) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsJimushoIDNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiFintechYosoReverseConvertReceipt.JimushoIDColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetJimushoIDNull()
-            Me(Me.tableM_ZaiFintechYosoReverseConvertReceipt.JimushoIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

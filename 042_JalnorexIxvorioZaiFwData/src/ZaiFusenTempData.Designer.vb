@@ -455,7 +455,7 @@ Partial Public Class ZaiFusenTempData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddT_ZaiFusenTempRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal DenpyoKanriNumber As Integer, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date, ByVal DeleteKbn As Boolean, ByVal FusenTitle As String, ByVal FusenText As String, ByVal SerialNumber As Integer, ByVal FusenColorKbn As String) As T_ZaiFusenTempRow
+        Public Overloads Function AddT_ZaiFusenTempRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal DenpyoKanriNumber As Integer, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date, ByVal DeleteKbn As Boolean, ByVal FusenTitle As String, ByVal FusenText As String, ByVal SerialNumber As Integer, ByVal FusenColorKbn As Integer) As T_ZaiFusenTempRow
             Dim rowT_ZaiFusenTempRow As T_ZaiFusenTempRow = CType(Me.NewRow,T_ZaiFusenTempRow)
             Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, DenpyoKanriNumber, RowVersion, LastUpdateUserID, LastUpdateTime, DeleteKbn, FusenTitle, FusenText, SerialNumber, FusenColorKbn}
             rowT_ZaiFusenTempRow.ItemArray = columnValuesArray
@@ -516,7 +516,7 @@ Partial Public Class ZaiFusenTempData
             MyBase.Columns.Add(Me.columnFusenText)
             Me.columnSerialNumber = New Global.System.Data.DataColumn("SerialNumber", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSerialNumber)
-            Me.columnFusenColorKbn = New Global.System.Data.DataColumn("FusenColorKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnFusenColorKbn = New Global.System.Data.DataColumn("FusenColorKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFusenColorKbn)
         End Sub
         
@@ -909,10 +909,10 @@ Partial Public Class ZaiFusenTempData
             End Set
         End Property
         
-        Public Property FusenColorKbn() As String
+        Public Property FusenColorKbn() As Integer
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableT_ZaiFusenTemp.FusenColorKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableT_ZaiFusenTemp.FusenColorKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'T_ZaiFusenTemp' にある列 'FusenColorKbn' の値は DBNull です。", e)
                 End Try

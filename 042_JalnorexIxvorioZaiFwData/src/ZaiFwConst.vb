@@ -745,6 +745,59 @@ Public Class ZaiFwConst
         Keieibunseki = 1
         Kanrishiryo = 2
         Furikaedenpyo = 3
+        ' Names the reports pass for these four colour categories: no category (Kara gets
+        ' no colours at all), trial balances, analysis sheets, management sheets (budget,
+        ' departments, projects, cash flow, sub-ledgers, special) and slips.
+        None = -1
+        Non = -1
+        Kara = -1
+        Gt = 0
+        Kanjoshiki = 0
+        Chohyo = 0
+        Form0301 = 0
+        ZaiNormal = 0
+        LedData = 0
+        ZAI = 0
+        All = 0
+        Y = 0
+        KEISAN = 0
+        KeieiJotaiBunsekiZai = 1
+        System = 1
+        Body = 1
+        TableCaption = 1
+        Normal = 1
+        TypeKbId = 1
+        Print = 1
+        Blank = 1
+        Ja = 1
+        Add = 1
+        改訂 = 1
+        A = 2
+        Zei = 2
+        Bukyokubetsu = 2
+        Kanrihyo = 2
+        Detail = 2
+        Balance = 2
+        onp_Color = 2
+        MeisaiPj = 2
+        Cf = 2
+        [Default] = 2
+        ZaiCfTofunoKimatsuZandaka = 2
+        Hj = 2
+        HjReport = 2
+        Hibetsu = 2
+        Subreport = 2
+        THISTERM = 2
+        ZaiTa = 2
+        FshReport = 2
+        GappeiHokokusho = 2
+        obj = 2
+        mst = 2
+        Report = 2
+        ReportEdit = 2
+        日報 = 2
+        Shiwake = 3
+        Furikae = 3
     End Enum
 
     ''' <summary>
@@ -756,6 +809,28 @@ Public Class ZaiFwConst
         Orange = 2
         GrayScale = 3
         NoneColor = 9
+        ' The monochrome set a black-and-white printer falls back to, and "no colour".
+        A = 3
+        black = 3
+        None = 9
+    End Enum
+
+    ''' <summary>
+    ''' KamokuTaikeiID: 0 corporate, 1 personal, 2 medical corporate, 3 medical practice,
+    ''' 4 construction corporate (the order of the sheet names of the trend report).
+    ''' </summary>
+    Public Enum KamokuTaikei As Integer
+        Personal = 1
+        Ikou = 2
+        IkouKaigyoui = 3
+    End Enum
+
+    ''' <summary>
+    ''' GyoKbn of the daily totals: 1 a detail line, 2 the total line.
+    ''' </summary>
+    Public Enum GyoKubun As Integer
+        Meisai = 1
+        Gokei = 2
     End Enum
 
     ''' <summary>
@@ -780,6 +855,15 @@ Public Class ZaiFwConst
         NonColor = 9
         ' The note was peeled off.
         Del = 10
+        ' "No colour" (9) and orange (2, the third note image) under the names of the journal
+        ' list, the format settings and the error search settings.
+        NotSet = 9
+        None = 9
+        Non = 9
+        NO_SELECT = 9
+        NoDisplay = 9
+        なし = 9
+        Orange = 2
     End Enum
 
     ''' <summary>
@@ -871,6 +955,50 @@ Public Class ZaiFwConst
         Year = 1
         ' The year before the current one (GetTsukiInfo 2).
         Zenki = 2
+        ' Tax-rate periods: a slip dated after ToJigyoNendo is ToJiki/Kichu (the year after,
+        ' GetZeiritsuValidDate +3 months), any other slip ToTouki/Kimatsu.
+        ToJiki = 0
+        Kichu = 0
+        ToTouki = 1
+        Kimatsu = 1
+        ' The current fiscal year: CF balances (M_ZaiCFZaimuZandaka KiKbn "1"), month editors,
+        ' and the consumption-tax form period.
+        ToujitsuDenpyou = 1
+        Ki1 = 1
+        Fudosanchi = 1
+        ' The next term (0): the widest tax-rate date (GetZeiritsuValidDate), a slip dated after
+        ' ToJigyoNendo (Kako), the journal tax guide (extended cut-offs), the settlement months
+        ' (+13) and the error-check output kinds paired with Kessan.
+        YokkiKessan = 0
+        Kako = 0
+        AllKB = 0
+        Shiwake = 0
+        KisyoKeisan = 0
+        KiKbn0 = 0
+        KOREIJI = 0
+        Creating = 0
+        ' The current term (1): a slip up to ToJigyoNendo, the check-period month editors and the
+        ' error-check output kinds paired with Toki.
+        GenKi = 1
+        Kitou = 1
+        Kincho = 1
+        AllDeta = 1
+        ' No term given (as Kbn_None).
+        NoneKian = 10
+    End Enum
+
+    ''' <summary>
+    ''' The dataVersion passed to ZandakaRecalcOnly (0 by default).
+    ''' </summary>
+    Public Enum ZandakaCalculateLogicKbn As Integer
+        [Default] = 0
+    End Enum
+
+    ''' <summary>
+    ''' The KiKbn of M_ZaiCFZandaka that a program writes (CF calculation: the current year).
+    ''' </summary>
+    Public Enum ProgramKbn As Integer
+        CfCalc = 1
     End Enum
 
     ''' <summary>

@@ -22,6 +22,14 @@ Namespace Global.Jalnorex.Ixvorio.Zai.Fw
             ZenKi = 2
         End Enum
 
+        ''' <summary>
+        ''' TanitsuFukugoKbn of C_ZaiFurikaeInfo: 0 a single-entry line, 1 a line of a compound slip.
+        ''' </summary>
+        Public Enum TanitsuFukugo As Integer
+            Tanitsu = 0
+            TanitsuOmote = 1
+        End Enum
+
     End Class
 
     ''' <summary>

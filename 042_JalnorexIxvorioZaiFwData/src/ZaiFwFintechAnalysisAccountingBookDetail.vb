@@ -33,4 +33,10 @@ Public Class ZaiFwFintechAnalysisAccountingBookDetail
     Public Property AiteKamokuMatchRate As Double                  '相手科目名ID類似率
     Public Property AiteHojoMatchRate As Double                  '相手補助科目名ID類似率
     Public Property SetType As Integer
+    ''' <summary>利用者が訂正を返した明細</summary>
+    Public Property IsFeedback As Boolean
+    ''' <summary>利用者が削除した明細</summary>
+    Public Property IsDeleted As Boolean
+    ''' <summary>残高の相殺行（0 は通常の明細）</summary>
+    Public Property BalanceOffset As Integer
 End Class

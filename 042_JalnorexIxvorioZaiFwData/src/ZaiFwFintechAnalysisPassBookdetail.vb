@@ -15,4 +15,12 @@ Public Class ZaiFwFintechAnalysisPassBookdetail
     Public Property KamokuCode As String                ' 勘定科目コード
     Public Property Keyword As String                   ' キーワード
     Public Property LinePosition As ZaiFwFintechAnalysisItemPosition  ' 1行全体の座標情報
+    ''' <summary>利用者が訂正を返した明細</summary>
+    Public Property IsFeedback As Boolean
+    ''' <summary>利用者が削除した明細</summary>
+    Public Property IsDeleted As Boolean
+    ''' <summary>残高の相殺行（0 は通常の明細）</summary>
+    Public Property BalanceOffset As Integer
+    ''' <summary>入出金額（解析した文字列）</summary>
+    Public Property DepositWithdrawal As String
 End Class

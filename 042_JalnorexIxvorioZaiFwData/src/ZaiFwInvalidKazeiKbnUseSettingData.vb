@@ -52,4 +52,7 @@ Public Class ZaiFwInvalidKazeiKbnUseSettingData
                m_IsUseVer27_2 = value
            End Set
        End Property
+
+       ''' <summary>画面に出すメッセージ（設計時は Nothing）</summary>
+       Public Property Message As String
    End Class

@@ -301,6 +301,8 @@ Partial Public Class ZaiGokeiKamokuData
         
         Private columnBumonNaibuID As Global.System.Data.DataColumn
         
+        Private columnShiyoKbn As Global.System.Data.DataColumn
+        
         Private columnRowVersion As Global.System.Data.DataColumn
         
         Private columnLastUpdateUserID As Global.System.Data.DataColumn
@@ -456,6 +458,14 @@ Partial Public Class ZaiGokeiKamokuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ShiyoKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShiyoKbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property RowVersionColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnRowVersion
@@ -515,9 +525,9 @@ Partial Public Class ZaiGokeiKamokuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiGokeiKamokuRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal GokeiNaibuID As Integer, ByVal GokeiCodeChar As String, ByVal HyojiName As String, ByVal YosoKbn As String, ByVal KamokuCodeChar As String, ByVal HojoCode As String, ByVal GokeiCode As Integer, ByVal KariKashiKbn As String, ByVal BSPLKbn As String, ByVal YosoShikibetsuID As String, ByVal KamokuTaikeiNaibuID As Integer, ByVal BumonNaibuID As Integer, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiGokeiKamokuRow
+        Public Overloads Function AddM_ZaiGokeiKamokuRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal GokeiNaibuID As Integer, ByVal GokeiCodeChar As String, ByVal HyojiName As String, ByVal YosoKbn As String, ByVal KamokuCodeChar As String, ByVal HojoCode As String, ByVal GokeiCode As Integer, ByVal KariKashiKbn As String, ByVal BSPLKbn As String, ByVal YosoShikibetsuID As String, ByVal KamokuTaikeiNaibuID As Integer, ByVal BumonNaibuID As Integer, ByVal ShiyoKbn As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiGokeiKamokuRow
             Dim rowM_ZaiGokeiKamokuRow As M_ZaiGokeiKamokuRow = CType(Me.NewRow,M_ZaiGokeiKamokuRow)
-            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, GokeiNaibuID, GokeiCodeChar, HyojiName, YosoKbn, KamokuCodeChar, HojoCode, GokeiCode, KariKashiKbn, BSPLKbn, YosoShikibetsuID, KamokuTaikeiNaibuID, BumonNaibuID, RowVersion, LastUpdateUserID, LastUpdateTime}
+            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, GokeiNaibuID, GokeiCodeChar, HyojiName, YosoKbn, KamokuCodeChar, HojoCode, GokeiCode, KariKashiKbn, BSPLKbn, YosoShikibetsuID, KamokuTaikeiNaibuID, BumonNaibuID, ShiyoKbn, RowVersion, LastUpdateUserID, LastUpdateTime}
             rowM_ZaiGokeiKamokuRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowM_ZaiGokeiKamokuRow)
             Return rowM_ZaiGokeiKamokuRow
@@ -554,6 +564,7 @@ Partial Public Class ZaiGokeiKamokuData
             Me.columnYosoShikibetsuID = MyBase.Columns("YosoShikibetsuID")
             Me.columnKamokuTaikeiNaibuID = MyBase.Columns("KamokuTaikeiNaibuID")
             Me.columnBumonNaibuID = MyBase.Columns("BumonNaibuID")
+            Me.columnShiyoKbn = MyBase.Columns("ShiyoKbn")
             Me.columnRowVersion = MyBase.Columns("RowVersion")
             Me.columnLastUpdateUserID = MyBase.Columns("LastUpdateUserID")
             Me.columnLastUpdateTime = MyBase.Columns("LastUpdateTime")
@@ -590,6 +601,8 @@ Partial Public Class ZaiGokeiKamokuData
             MyBase.Columns.Add(Me.columnKamokuTaikeiNaibuID)
             Me.columnBumonNaibuID = New Global.System.Data.DataColumn("BumonNaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBumonNaibuID)
+            Me.columnShiyoKbn = New Global.System.Data.DataColumn("ShiyoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShiyoKbn)
             Me.columnRowVersion = New Global.System.Data.DataColumn("RowVersion", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRowVersion)
             Me.columnLastUpdateUserID = New Global.System.Data.DataColumn("LastUpdateUserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -1074,6 +1087,30 @@ Partial Public Class ZaiGokeiKamokuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NShiyoKbn() As Object
+            Get
+                Return Me(Me.tableM_ZaiGokeiKamoku.ShiyoKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiGokeiKamoku.ShiyoKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property ShiyoKbn() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiGokeiKamoku.ShiyoKbnColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiGokeiKamoku' にある列 'ShiyoKbn' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiGokeiKamoku.ShiyoKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NRowVersion() As Object
             Get
                 Return Me(Me.tableM_ZaiGokeiKamoku.RowVersionColumn.ColumnName)
@@ -1310,6 +1347,18 @@ Partial Public Class ZaiGokeiKamokuData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetBumonNaibuIDNull()
             Me(Me.tableM_ZaiGokeiKamoku.BumonNaibuIDColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsShiyoKbnNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiGokeiKamoku.ShiyoKbnColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetShiyoKbnNull()
+            Me(Me.tableM_ZaiGokeiKamoku.ShiyoKbnColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

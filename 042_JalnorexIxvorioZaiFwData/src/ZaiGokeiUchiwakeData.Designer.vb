@@ -285,6 +285,8 @@ Partial Public Class ZaiGokeiUchiwakeData
         
         Private columnKamokuTaikeiNaibuID As Global.System.Data.DataColumn
         
+        Private columnOutputKbn As Global.System.Data.DataColumn
+        
         Private columnRowVersion As Global.System.Data.DataColumn
         
         Private columnLastUpdateUserID As Global.System.Data.DataColumn
@@ -376,6 +378,14 @@ Partial Public Class ZaiGokeiUchiwakeData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OutputKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOutputKbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property RowVersionColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnRowVersion
@@ -435,9 +445,9 @@ Partial Public Class ZaiGokeiUchiwakeData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiGokeiUchiwakeRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal UchiwakeNumber As Integer, ByVal UchiwakeHyodai As String, ByVal ChohyoNumber As Integer, ByVal KamokuTaikeiNaibuID As Integer, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiGokeiUchiwakeRow
+        Public Overloads Function AddM_ZaiGokeiUchiwakeRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal UchiwakeNumber As Integer, ByVal UchiwakeHyodai As String, ByVal ChohyoNumber As Integer, ByVal KamokuTaikeiNaibuID As Integer, ByVal OutputKbn As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiGokeiUchiwakeRow
             Dim rowM_ZaiGokeiUchiwakeRow As M_ZaiGokeiUchiwakeRow = CType(Me.NewRow,M_ZaiGokeiUchiwakeRow)
-            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, UchiwakeNumber, UchiwakeHyodai, ChohyoNumber, KamokuTaikeiNaibuID, RowVersion, LastUpdateUserID, LastUpdateTime}
+            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, UchiwakeNumber, UchiwakeHyodai, ChohyoNumber, KamokuTaikeiNaibuID, OutputKbn, RowVersion, LastUpdateUserID, LastUpdateTime}
             rowM_ZaiGokeiUchiwakeRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowM_ZaiGokeiUchiwakeRow)
             Return rowM_ZaiGokeiUchiwakeRow
@@ -466,6 +476,7 @@ Partial Public Class ZaiGokeiUchiwakeData
             Me.columnUchiwakeHyodai = MyBase.Columns("UchiwakeHyodai")
             Me.columnChohyoNumber = MyBase.Columns("ChohyoNumber")
             Me.columnKamokuTaikeiNaibuID = MyBase.Columns("KamokuTaikeiNaibuID")
+            Me.columnOutputKbn = MyBase.Columns("OutputKbn")
             Me.columnRowVersion = MyBase.Columns("RowVersion")
             Me.columnLastUpdateUserID = MyBase.Columns("LastUpdateUserID")
             Me.columnLastUpdateTime = MyBase.Columns("LastUpdateTime")
@@ -486,6 +497,8 @@ Partial Public Class ZaiGokeiUchiwakeData
             MyBase.Columns.Add(Me.columnChohyoNumber)
             Me.columnKamokuTaikeiNaibuID = New Global.System.Data.DataColumn("KamokuTaikeiNaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamokuTaikeiNaibuID)
+            Me.columnOutputKbn = New Global.System.Data.DataColumn("OutputKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOutputKbn)
             Me.columnRowVersion = New Global.System.Data.DataColumn("RowVersion", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRowVersion)
             Me.columnLastUpdateUserID = New Global.System.Data.DataColumn("LastUpdateUserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -778,6 +791,30 @@ Partial Public Class ZaiGokeiUchiwakeData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NOutputKbn() As Object
+            Get
+                Return Me(Me.tableM_ZaiGokeiUchiwake.OutputKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiGokeiUchiwake.OutputKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property OutputKbn() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiGokeiUchiwake.OutputKbnColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiGokeiUchiwake' にある列 'OutputKbn' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiGokeiUchiwake.OutputKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NRowVersion() As Object
             Get
                 Return Me(Me.tableM_ZaiGokeiUchiwake.RowVersionColumn.ColumnName)
@@ -918,6 +955,18 @@ Partial Public Class ZaiGokeiUchiwakeData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetKamokuTaikeiNaibuIDNull()
             Me(Me.tableM_ZaiGokeiUchiwake.KamokuTaikeiNaibuIDColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsOutputKbnNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiGokeiUchiwake.OutputKbnColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetOutputKbnNull()
+            Me(Me.tableM_ZaiGokeiUchiwake.OutputKbnColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

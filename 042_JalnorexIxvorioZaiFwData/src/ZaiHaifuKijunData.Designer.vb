@@ -435,6 +435,12 @@ Partial Public Class ZaiHaifuKijunData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByJimushoIDNaibuIDBumonNaibuIDKamokuNaibuID(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal BumonNaibuID As Integer, ByVal KamokuNaibuID As Integer) As M_ZaiHaifuKijunRow
+            Return CType(Me.Rows.Find(New Object() {JimushoID, NaibuID, BumonNaibuID, KamokuNaibuID}),M_ZaiHaifuKijunRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As M_ZaiHaifuKijunDataTable = CType(MyBase.Clone,M_ZaiHaifuKijunDataTable)
             cln.InitVars
@@ -479,6 +485,11 @@ Partial Public Class ZaiHaifuKijunData
             MyBase.Columns.Add(Me.columnLastUpdateTime)
             Me.columnHaifuKijunCode = New Global.System.Data.DataColumn("HaifuKijunCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHaifuKijunCode)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnJimushoID, Me.columnNaibuID, Me.columnBumonNaibuID, Me.columnKamokuNaibuID}, true))
+            Me.columnJimushoID.AllowDBNull = false
+            Me.columnNaibuID.AllowDBNull = false
+            Me.columnBumonNaibuID.AllowDBNull = false
+            Me.columnKamokuNaibuID.AllowDBNull = false
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -632,11 +643,7 @@ Partial Public Class ZaiHaifuKijunData
         
         Public Property JimushoID() As String
             Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiHaifuKijun.JimushoIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiHaifuKijun' にある列 'JimushoID' の値は DBNull です。", e)
-                End Try
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiHaifuKijun.JimushoIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_ZaiHaifuKijun.JimushoIDColumn.ColumnName) = value
@@ -656,11 +663,7 @@ Partial Public Class ZaiHaifuKijunData
         
         Public Property NaibuID() As Integer
             Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiHaifuKijun.NaibuIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiHaifuKijun' にある列 'NaibuID' の値は DBNull です。", e)
-                End Try
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiHaifuKijun.NaibuIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_ZaiHaifuKijun.NaibuIDColumn.ColumnName) = value
@@ -680,11 +683,7 @@ Partial Public Class ZaiHaifuKijunData
         
         Public Property BumonNaibuID() As Integer
             Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiHaifuKijun.BumonNaibuIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiHaifuKijun' にある列 'BumonNaibuID' の値は DBNull です。", e)
-                End Try
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiHaifuKijun.BumonNaibuIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_ZaiHaifuKijun.BumonNaibuIDColumn.ColumnName) = value
@@ -704,11 +703,7 @@ Partial Public Class ZaiHaifuKijunData
         
         Public Property KamokuNaibuID() As Integer
             Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiHaifuKijun.KamokuNaibuIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiHaifuKijun' にある列 'KamokuNaibuID' の値は DBNull です。", e)
-                End Try
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiHaifuKijun.KamokuNaibuIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_ZaiHaifuKijun.KamokuNaibuIDColumn.ColumnName) = value
@@ -810,54 +805,6 @@ Partial Public Class ZaiHaifuKijunData
                 Me(Me.tableM_ZaiHaifuKijun.HaifuKijunCodeColumn.ColumnName) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsJimushoIDNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiHaifuKijun.JimushoIDColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetJimushoIDNull()
-            Me(Me.tableM_ZaiHaifuKijun.JimushoIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsNaibuIDNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiHaifuKijun.NaibuIDColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetNaibuIDNull()
-            Me(Me.tableM_ZaiHaifuKijun.NaibuIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsBumonNaibuIDNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiHaifuKijun.BumonNaibuIDColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetBumonNaibuIDNull()
-            Me(Me.tableM_ZaiHaifuKijun.BumonNaibuIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsKamokuNaibuIDNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiHaifuKijun.KamokuNaibuIDColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetKamokuNaibuIDNull()
-            Me(Me.tableM_ZaiHaifuKijun.KamokuNaibuIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

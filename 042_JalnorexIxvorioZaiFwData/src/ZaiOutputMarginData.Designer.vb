@@ -455,7 +455,7 @@ Partial Public Class ZaiOutputMarginData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiOutputMarginRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal ClassName As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date, ByVal TrademarkKbn As String, ByVal TrademarkOutputKbn As String, ByVal TrademarkPosKbn As String, ByVal TimeStampOutputKbn As String, ByVal TimeStampPosKbn As String) As M_ZaiOutputMarginRow
+        Public Overloads Function AddM_ZaiOutputMarginRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal ClassName As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date, ByVal TrademarkKbn As String, ByVal TrademarkOutputKbn As Boolean, ByVal TrademarkPosKbn As String, ByVal TimeStampOutputKbn As Boolean, ByVal TimeStampPosKbn As String) As M_ZaiOutputMarginRow
             Dim rowM_ZaiOutputMarginRow As M_ZaiOutputMarginRow = CType(Me.NewRow,M_ZaiOutputMarginRow)
             Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, ClassName, RowVersion, LastUpdateUserID, LastUpdateTime, TrademarkKbn, TrademarkOutputKbn, TrademarkPosKbn, TimeStampOutputKbn, TimeStampPosKbn}
             rowM_ZaiOutputMarginRow.ItemArray = columnValuesArray
@@ -510,11 +510,11 @@ Partial Public Class ZaiOutputMarginData
             MyBase.Columns.Add(Me.columnLastUpdateTime)
             Me.columnTrademarkKbn = New Global.System.Data.DataColumn("TrademarkKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTrademarkKbn)
-            Me.columnTrademarkOutputKbn = New Global.System.Data.DataColumn("TrademarkOutputKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTrademarkOutputKbn = New Global.System.Data.DataColumn("TrademarkOutputKbn", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTrademarkOutputKbn)
             Me.columnTrademarkPosKbn = New Global.System.Data.DataColumn("TrademarkPosKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTrademarkPosKbn)
-            Me.columnTimeStampOutputKbn = New Global.System.Data.DataColumn("TimeStampOutputKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTimeStampOutputKbn = New Global.System.Data.DataColumn("TimeStampOutputKbn", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTimeStampOutputKbn)
             Me.columnTimeStampPosKbn = New Global.System.Data.DataColumn("TimeStampPosKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTimeStampPosKbn)
@@ -837,10 +837,10 @@ Partial Public Class ZaiOutputMarginData
             End Set
         End Property
         
-        Public Property TrademarkOutputKbn() As String
+        Public Property TrademarkOutputKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiOutputMargin.TrademarkOutputKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_ZaiOutputMargin.TrademarkOutputKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiOutputMargin' にある列 'TrademarkOutputKbn' の値は DBNull です。", e)
                 End Try
@@ -885,10 +885,10 @@ Partial Public Class ZaiOutputMarginData
             End Set
         End Property
         
-        Public Property TimeStampOutputKbn() As String
+        Public Property TimeStampOutputKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiOutputMargin.TimeStampOutputKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_ZaiOutputMargin.TimeStampOutputKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiOutputMargin' にある列 'TimeStampOutputKbn' の値は DBNull です。", e)
                 End Try

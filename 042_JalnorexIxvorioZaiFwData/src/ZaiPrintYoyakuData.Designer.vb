@@ -315,6 +315,8 @@ Partial Public Class ZaiPrintYoyakuData
         
         Private columnOutputStyleUIClassName As Global.System.Data.DataColumn
         
+        Private columnOutputStyleTreeNodeName As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -519,6 +521,14 @@ Partial Public Class ZaiPrintYoyakuData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OutputStyleTreeNodeNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOutputStyleTreeNodeName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -555,9 +565,9 @@ Partial Public Class ZaiPrintYoyakuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiPrintYoyakuRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal YoyakuGroupCode As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date, ByVal SortNumber As Integer, ByVal NumberOfCopy1 As String, ByVal NumberOfCopy2 As String, ByVal NumberOfCopy3 As String, ByVal NumberOfCopy4 As String, ByVal NumberOfCopy5 As String, ByVal NumberOfCopy6 As String, ByVal NumberOfCopy7 As String, ByVal NumberOfCopy8 As String, ByVal NumberOfCopy9 As String, ByVal NumberOfCopy10 As String, ByVal NumberOfCopy11 As String, ByVal NumberOfCopy12 As String, ByVal NumberOfCopy13 As String, ByVal OutputStyleUIClassName As String) As M_ZaiPrintYoyakuRow
+        Public Overloads Function AddM_ZaiPrintYoyakuRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal YoyakuGroupCode As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date, ByVal SortNumber As Integer, ByVal NumberOfCopy1 As String, ByVal NumberOfCopy2 As String, ByVal NumberOfCopy3 As String, ByVal NumberOfCopy4 As String, ByVal NumberOfCopy5 As String, ByVal NumberOfCopy6 As String, ByVal NumberOfCopy7 As String, ByVal NumberOfCopy8 As String, ByVal NumberOfCopy9 As String, ByVal NumberOfCopy10 As String, ByVal NumberOfCopy11 As String, ByVal NumberOfCopy12 As String, ByVal NumberOfCopy13 As String, ByVal OutputStyleUIClassName As String, ByVal OutputStyleTreeNodeName As String) As M_ZaiPrintYoyakuRow
             Dim rowM_ZaiPrintYoyakuRow As M_ZaiPrintYoyakuRow = CType(Me.NewRow,M_ZaiPrintYoyakuRow)
-            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, YoyakuGroupCode, RowVersion, LastUpdateUserID, LastUpdateTime, SortNumber, NumberOfCopy1, NumberOfCopy2, NumberOfCopy3, NumberOfCopy4, NumberOfCopy5, NumberOfCopy6, NumberOfCopy7, NumberOfCopy8, NumberOfCopy9, NumberOfCopy10, NumberOfCopy11, NumberOfCopy12, NumberOfCopy13, OutputStyleUIClassName}
+            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, YoyakuGroupCode, RowVersion, LastUpdateUserID, LastUpdateTime, SortNumber, NumberOfCopy1, NumberOfCopy2, NumberOfCopy3, NumberOfCopy4, NumberOfCopy5, NumberOfCopy6, NumberOfCopy7, NumberOfCopy8, NumberOfCopy9, NumberOfCopy10, NumberOfCopy11, NumberOfCopy12, NumberOfCopy13, OutputStyleUIClassName, OutputStyleTreeNodeName}
             rowM_ZaiPrintYoyakuRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowM_ZaiPrintYoyakuRow)
             Return rowM_ZaiPrintYoyakuRow
@@ -601,6 +611,7 @@ Partial Public Class ZaiPrintYoyakuData
             Me.columnNumberOfCopy12 = MyBase.Columns("NumberOfCopy12")
             Me.columnNumberOfCopy13 = MyBase.Columns("NumberOfCopy13")
             Me.columnOutputStyleUIClassName = MyBase.Columns("OutputStyleUIClassName")
+            Me.columnOutputStyleTreeNodeName = MyBase.Columns("OutputStyleTreeNodeName")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -648,6 +659,8 @@ Partial Public Class ZaiPrintYoyakuData
             MyBase.Columns.Add(Me.columnNumberOfCopy13)
             Me.columnOutputStyleUIClassName = New Global.System.Data.DataColumn("OutputStyleUIClassName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOutputStyleUIClassName)
+            Me.columnOutputStyleTreeNodeName = New Global.System.Data.DataColumn("OutputStyleTreeNodeName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOutputStyleTreeNodeName)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1294,6 +1307,30 @@ Partial Public Class ZaiPrintYoyakuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NOutputStyleTreeNodeName() As Object
+            Get
+                Return Me(Me.tableM_ZaiPrintYoyaku.OutputStyleTreeNodeNameColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiPrintYoyaku.OutputStyleTreeNodeNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property OutputStyleTreeNodeName() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiPrintYoyaku.OutputStyleTreeNodeNameColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiPrintYoyaku' にある列 'OutputStyleTreeNodeName' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiPrintYoyaku.OutputStyleTreeNodeNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsJimushoIDNull() As Boolean
             Return Me.IsNull(Me.tableM_ZaiPrintYoyaku.JimushoIDColumn.ColumnName)
         End Function
@@ -1542,6 +1579,18 @@ Partial Public Class ZaiPrintYoyakuData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetOutputStyleUIClassNameNull()
             Me(Me.tableM_ZaiPrintYoyaku.OutputStyleUIClassNameColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsOutputStyleTreeNodeNameNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiPrintYoyaku.OutputStyleTreeNodeNameColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetOutputStyleTreeNodeNameNull()
+            Me(Me.tableM_ZaiPrintYoyaku.OutputStyleTreeNodeNameColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

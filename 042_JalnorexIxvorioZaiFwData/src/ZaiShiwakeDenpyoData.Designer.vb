@@ -736,7 +736,7 @@ Public Class ZaiShiwakeDenpyoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Items(ByVal index As Integer) As M_ZaiShiwakeDenpyoRow
+        Public Default ReadOnly Property Item(ByVal index As Integer) As M_ZaiShiwakeDenpyoRow
             Get
                 Return CType(Me.Rows(index),M_ZaiShiwakeDenpyoRow)
             End Get

@@ -522,13 +522,13 @@ Partial Public Class ZaiGtMotochoLogic
         ' A missing claim-kind match is replaced by a default instance, so the ControlKbn
         ' checks below read that instead of Nothing.
         Dim KariSeikyuKbnData As Zai.Fw.Data.ZaiFwSeikyuKbnData =
-            seikyuKbnData.FirstOrDefault(Function(data) data.Num = cZaiTannitsuInfoRow.KariKamokuKojoSeikyucd)
+            seikyuKbnData.FirstOrDefault(Function(data) data.SeikyuKbn = cZaiTannitsuInfoRow.KariSeikyuKbn)
         If CObj(KariSeikyuKbnData) Is Nothing Then
             KariSeikyuKbnData = New Zai.Fw.Data.ZaiFwSeikyuKbnData()
         End If
 
         Dim KashiSeikyuKbnData As Zai.Fw.Data.ZaiFwSeikyuKbnData =
-            seikyuKbnData.FirstOrDefault(Function(data) data.Num = cZaiTannitsuInfoRow.KashiKamokuKojoSeikyucd)
+            seikyuKbnData.FirstOrDefault(Function(data) data.SeikyuKbn = cZaiTannitsuInfoRow.KashiSeikyuKbn)
         If CObj(KashiSeikyuKbnData) Is Nothing Then
             KashiSeikyuKbnData = New Zai.Fw.Data.ZaiFwSeikyuKbnData()
         End If

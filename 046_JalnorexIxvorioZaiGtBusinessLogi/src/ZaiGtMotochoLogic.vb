@@ -394,12 +394,12 @@ Partial Public Class ZaiGtMotochoLogic
                 isKariKashiIitchiShohizeiOmit = (cZaiTannitsuInfo.C_ZaiTannitsuInfo(0).IsZeigakuDenpyoOmit AndAlso kariKashi_NotBlank)
 
                 ' 仮受抽出
-                Dim seikyuKbnKariUkeRo As ZaiFwSeikyuKbnData = fwSeikyuKbnListRo.FirstOrDefault(Function(dataRo1) dataRo1.NaibuID.Equals(cZaiTannitsuInfo.C_ZaiTannitsuInfo(0).KariKashiKbn))
+                Dim seikyuKbnKariUkeRo As ZaiFwSeikyuKbnData = fwSeikyuKbnListRo.FirstOrDefault(Function(dataRo1) dataRo1.SeikyuKbn.Equals(cZaiTannitsuInfo.C_ZaiTannitsuInfo(0).KariSeikyuKbn))
                 ' データが1件も ないときの null回避
                 seikyuKbnKariUkeRo = If(seikyuKbnKariUkeRo, New ZaiFwSeikyuKbnData)
 
                 ' 仮払抽出
-                Dim seikyuKbnKariBaraiRo As ZaiFwSeikyuKbnData = fwSeikyuKbnListRo.FirstOrDefault(Function(dataRo1) dataRo1.NaibuID.Equals(cZaiTannitsuInfo.C_ZaiTannitsuInfo(0).KashiKashiKbn))
+                Dim seikyuKbnKariBaraiRo As ZaiFwSeikyuKbnData = fwSeikyuKbnListRo.FirstOrDefault(Function(dataRo1) dataRo1.SeikyuKbn.Equals(cZaiTannitsuInfo.C_ZaiTannitsuInfo(0).KashiSeikyuKbn))
                 ' データが1件も ないときの null回避
                 seikyuKbnKariBaraiRo = If(seikyuKbnKariBaraiRo, New ZaiFwSeikyuKbnData)
 

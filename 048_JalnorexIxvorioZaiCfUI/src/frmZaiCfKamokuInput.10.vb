@@ -10,30 +10,6 @@ Partial Public Class frmZaiCfKamokuInput
 
 #Region " プロパティ "
 
-    ''' <summary>
-    ''' 勘定科目GuideUI
-    ''' </summary>
-    ''' <value></value>
-    ''' <returns></returns>
-    ''' <remarks></remarks>
-    Private Property guiKamokuGuide() As frmZaiFwKamokuGuide
-
-    ''' <summary>
-    ''' 補助科目ガイド
-    ''' </summary>
-    ''' <value></value>
-    ''' <returns></returns>
-    ''' <remarks></remarks>
-    Private Property guiHojoGuide() As frmZaiFwHojoKamokuGuide
-
-    ''' <summary>
-    ''' 科目シート
-    ''' </summary>
-    ''' <value></value>
-    ''' <returns></returns>
-    ''' <remarks></remarks>
-    Private Property shtKamokuList() As JalnorexSheetEx
-
 #End Region
 
 #Region "チェックメソッド"

@@ -220,6 +220,9 @@ Public Class ZaiKsConst
         Title = 0
         Detail = 1
         Total = 2
+        TitleCategory = Title
+        TitleIndent = Detail
+        TotalIndent = Total
     End Enum
     Public Enum HaichiKbn
         L = 0

@@ -291,6 +291,24 @@ Partial Public Class CZaiCSVKessanshoData
         
         Private columnNaiyo As Global.System.Data.DataColumn
         
+        Private columneTaxIndustry As Global.System.Data.DataColumn
+        
+        Private columneTaxCategory As Global.System.Data.DataColumn
+        
+        Private columneTaxCode As Global.System.Data.DataColumn
+        
+        Private columneTaxInputNumber As Global.System.Data.DataColumn
+        
+        Private columneTaxKamokuName As Global.System.Data.DataColumn
+        
+        Private columneTaxElementName As Global.System.Data.DataColumn
+        
+        Private columneTaxChukiContentCode As Global.System.Data.DataColumn
+        
+        Private columneTaxChukiContentName As Global.System.Data.DataColumn
+        
+        Private columneTaxRepeatSetKbn As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -399,6 +417,78 @@ Partial Public Class CZaiCSVKessanshoData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property eTaxIndustryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columneTaxIndustry
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property eTaxCategoryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columneTaxCategory
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property eTaxCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columneTaxCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property eTaxInputNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columneTaxInputNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property eTaxKamokuNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columneTaxKamokuName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property eTaxElementNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columneTaxElementName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property eTaxChukiContentCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columneTaxChukiContentCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property eTaxChukiContentNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columneTaxChukiContentName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property eTaxRepeatSetKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columneTaxRepeatSetKbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -435,9 +525,9 @@ Partial Public Class CZaiCSVKessanshoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiCSVKessanshoRow(ByVal HyoKbn As Integer, ByVal Renban As Integer, ByVal DataType As String, ByVal Indent As Integer, ByVal Code As String, ByVal Name As String, ByVal YosoKbn As String, ByVal Kingaku As Decimal, ByVal Naiyo As String) As C_ZaiCSVKessanshoRow
+        Public Overloads Function AddC_ZaiCSVKessanshoRow(ByVal HyoKbn As Integer, ByVal Renban As Integer, ByVal DataType As String, ByVal Indent As Integer, ByVal Code As String, ByVal Name As String, ByVal YosoKbn As String, ByVal Kingaku As Decimal, ByVal Naiyo As String, ByVal eTaxIndustry As String, ByVal eTaxCategory As String, ByVal eTaxCode As String, ByVal eTaxInputNumber As Integer, ByVal eTaxKamokuName As String, ByVal eTaxElementName As String, ByVal eTaxChukiContentCode As String, ByVal eTaxChukiContentName As String, ByVal eTaxRepeatSetKbn As Integer) As C_ZaiCSVKessanshoRow
             Dim rowC_ZaiCSVKessanshoRow As C_ZaiCSVKessanshoRow = CType(Me.NewRow,C_ZaiCSVKessanshoRow)
-            Dim columnValuesArray() As Object = New Object() {HyoKbn, Renban, DataType, Indent, Code, Name, YosoKbn, Kingaku, Naiyo}
+            Dim columnValuesArray() As Object = New Object() {HyoKbn, Renban, DataType, Indent, Code, Name, YosoKbn, Kingaku, Naiyo, eTaxIndustry, eTaxCategory, eTaxCode, eTaxInputNumber, eTaxKamokuName, eTaxElementName, eTaxChukiContentCode, eTaxChukiContentName, eTaxRepeatSetKbn}
             rowC_ZaiCSVKessanshoRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowC_ZaiCSVKessanshoRow)
             Return rowC_ZaiCSVKessanshoRow
@@ -469,6 +559,15 @@ Partial Public Class CZaiCSVKessanshoData
             Me.columnYosoKbn = MyBase.Columns("YosoKbn")
             Me.columnKingaku = MyBase.Columns("Kingaku")
             Me.columnNaiyo = MyBase.Columns("Naiyo")
+            Me.columneTaxIndustry = MyBase.Columns("eTaxIndustry")
+            Me.columneTaxCategory = MyBase.Columns("eTaxCategory")
+            Me.columneTaxCode = MyBase.Columns("eTaxCode")
+            Me.columneTaxInputNumber = MyBase.Columns("eTaxInputNumber")
+            Me.columneTaxKamokuName = MyBase.Columns("eTaxKamokuName")
+            Me.columneTaxElementName = MyBase.Columns("eTaxElementName")
+            Me.columneTaxChukiContentCode = MyBase.Columns("eTaxChukiContentCode")
+            Me.columneTaxChukiContentName = MyBase.Columns("eTaxChukiContentName")
+            Me.columneTaxRepeatSetKbn = MyBase.Columns("eTaxRepeatSetKbn")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -492,6 +591,24 @@ Partial Public Class CZaiCSVKessanshoData
             MyBase.Columns.Add(Me.columnKingaku)
             Me.columnNaiyo = New Global.System.Data.DataColumn("Naiyo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNaiyo)
+            Me.columneTaxIndustry = New Global.System.Data.DataColumn("eTaxIndustry", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columneTaxIndustry)
+            Me.columneTaxCategory = New Global.System.Data.DataColumn("eTaxCategory", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columneTaxCategory)
+            Me.columneTaxCode = New Global.System.Data.DataColumn("eTaxCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columneTaxCode)
+            Me.columneTaxInputNumber = New Global.System.Data.DataColumn("eTaxInputNumber", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columneTaxInputNumber)
+            Me.columneTaxKamokuName = New Global.System.Data.DataColumn("eTaxKamokuName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columneTaxKamokuName)
+            Me.columneTaxElementName = New Global.System.Data.DataColumn("eTaxElementName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columneTaxElementName)
+            Me.columneTaxChukiContentCode = New Global.System.Data.DataColumn("eTaxChukiContentCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columneTaxChukiContentCode)
+            Me.columneTaxChukiContentName = New Global.System.Data.DataColumn("eTaxChukiContentName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columneTaxChukiContentName)
+            Me.columneTaxRepeatSetKbn = New Global.System.Data.DataColumn("eTaxRepeatSetKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columneTaxRepeatSetKbn)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -850,6 +967,222 @@ Partial Public Class CZaiCSVKessanshoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NeTaxIndustry() As Object
+            Get
+                Return Me(Me.tableC_ZaiCSVKessansho.eTaxIndustryColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiCSVKessansho.eTaxIndustryColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property eTaxIndustry() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCSVKessansho.eTaxIndustryColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCSVKessansho' にある列 'eTaxIndustry' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiCSVKessansho.eTaxIndustryColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NeTaxCategory() As Object
+            Get
+                Return Me(Me.tableC_ZaiCSVKessansho.eTaxCategoryColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiCSVKessansho.eTaxCategoryColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property eTaxCategory() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCSVKessansho.eTaxCategoryColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCSVKessansho' にある列 'eTaxCategory' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiCSVKessansho.eTaxCategoryColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NeTaxCode() As Object
+            Get
+                Return Me(Me.tableC_ZaiCSVKessansho.eTaxCodeColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiCSVKessansho.eTaxCodeColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property eTaxCode() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCSVKessansho.eTaxCodeColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCSVKessansho' にある列 'eTaxCode' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiCSVKessansho.eTaxCodeColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NeTaxInputNumber() As Object
+            Get
+                Return Me(Me.tableC_ZaiCSVKessansho.eTaxInputNumberColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiCSVKessansho.eTaxInputNumberColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property eTaxInputNumber() As Integer
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiCSVKessansho.eTaxInputNumberColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCSVKessansho' にある列 'eTaxInputNumber' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiCSVKessansho.eTaxInputNumberColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NeTaxKamokuName() As Object
+            Get
+                Return Me(Me.tableC_ZaiCSVKessansho.eTaxKamokuNameColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiCSVKessansho.eTaxKamokuNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property eTaxKamokuName() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCSVKessansho.eTaxKamokuNameColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCSVKessansho' にある列 'eTaxKamokuName' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiCSVKessansho.eTaxKamokuNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NeTaxElementName() As Object
+            Get
+                Return Me(Me.tableC_ZaiCSVKessansho.eTaxElementNameColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiCSVKessansho.eTaxElementNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property eTaxElementName() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCSVKessansho.eTaxElementNameColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCSVKessansho' にある列 'eTaxElementName' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiCSVKessansho.eTaxElementNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NeTaxChukiContentCode() As Object
+            Get
+                Return Me(Me.tableC_ZaiCSVKessansho.eTaxChukiContentCodeColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiCSVKessansho.eTaxChukiContentCodeColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property eTaxChukiContentCode() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCSVKessansho.eTaxChukiContentCodeColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCSVKessansho' にある列 'eTaxChukiContentCode' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiCSVKessansho.eTaxChukiContentCodeColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NeTaxChukiContentName() As Object
+            Get
+                Return Me(Me.tableC_ZaiCSVKessansho.eTaxChukiContentNameColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiCSVKessansho.eTaxChukiContentNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property eTaxChukiContentName() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCSVKessansho.eTaxChukiContentNameColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCSVKessansho' にある列 'eTaxChukiContentName' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiCSVKessansho.eTaxChukiContentNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NeTaxRepeatSetKbn() As Object
+            Get
+                Return Me(Me.tableC_ZaiCSVKessansho.eTaxRepeatSetKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiCSVKessansho.eTaxRepeatSetKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property eTaxRepeatSetKbn() As Integer
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiCSVKessansho.eTaxRepeatSetKbnColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCSVKessansho' にある列 'eTaxRepeatSetKbn' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiCSVKessansho.eTaxRepeatSetKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsHyoKbnNull() As Boolean
             Return Me.IsNull(Me.tableC_ZaiCSVKessansho.HyoKbnColumn.ColumnName)
         End Function
@@ -954,6 +1287,114 @@ Partial Public Class CZaiCSVKessanshoData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetNaiyoNull()
             Me(Me.tableC_ZaiCSVKessansho.NaiyoColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IseTaxIndustryNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiCSVKessansho.eTaxIndustryColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SeteTaxIndustryNull()
+            Me(Me.tableC_ZaiCSVKessansho.eTaxIndustryColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IseTaxCategoryNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiCSVKessansho.eTaxCategoryColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SeteTaxCategoryNull()
+            Me(Me.tableC_ZaiCSVKessansho.eTaxCategoryColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IseTaxCodeNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiCSVKessansho.eTaxCodeColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SeteTaxCodeNull()
+            Me(Me.tableC_ZaiCSVKessansho.eTaxCodeColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IseTaxInputNumberNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiCSVKessansho.eTaxInputNumberColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SeteTaxInputNumberNull()
+            Me(Me.tableC_ZaiCSVKessansho.eTaxInputNumberColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IseTaxKamokuNameNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiCSVKessansho.eTaxKamokuNameColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SeteTaxKamokuNameNull()
+            Me(Me.tableC_ZaiCSVKessansho.eTaxKamokuNameColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IseTaxElementNameNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiCSVKessansho.eTaxElementNameColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SeteTaxElementNameNull()
+            Me(Me.tableC_ZaiCSVKessansho.eTaxElementNameColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IseTaxChukiContentCodeNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiCSVKessansho.eTaxChukiContentCodeColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SeteTaxChukiContentCodeNull()
+            Me(Me.tableC_ZaiCSVKessansho.eTaxChukiContentCodeColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IseTaxChukiContentNameNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiCSVKessansho.eTaxChukiContentNameColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SeteTaxChukiContentNameNull()
+            Me(Me.tableC_ZaiCSVKessansho.eTaxChukiContentNameColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IseTaxRepeatSetKbnNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiCSVKessansho.eTaxRepeatSetKbnColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SeteTaxRepeatSetKbnNull()
+            Me(Me.tableC_ZaiCSVKessansho.eTaxRepeatSetKbnColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

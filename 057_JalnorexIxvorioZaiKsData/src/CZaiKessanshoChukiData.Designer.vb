@@ -277,6 +277,12 @@ Partial Public Class CZaiKessanshoChukiData
         
         Private columnDaiKomokuName As Global.System.Data.DataColumn
         
+        Private columnShoKomokuID As Global.System.Data.DataColumn
+        
+        Private columnShoKomokuName As Global.System.Data.DataColumn
+        
+        Private columnChukiNaiyo As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -329,6 +335,30 @@ Partial Public Class CZaiKessanshoChukiData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ShoKomokuIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShoKomokuID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ShoKomokuNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShoKomokuName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ChukiNaiyoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnChukiNaiyo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -365,9 +395,9 @@ Partial Public Class CZaiKessanshoChukiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiKessanshoChukiRow(ByVal DaiKomokuID As String, ByVal DaiKomokuName As String) As C_ZaiKessanshoChukiRow
+        Public Overloads Function AddC_ZaiKessanshoChukiRow(ByVal DaiKomokuID As String, ByVal DaiKomokuName As String, ByVal ShoKomokuID As String, ByVal ShoKomokuName As String, ByVal ChukiNaiyo As String) As C_ZaiKessanshoChukiRow
             Dim rowC_ZaiKessanshoChukiRow As C_ZaiKessanshoChukiRow = CType(Me.NewRow,C_ZaiKessanshoChukiRow)
-            Dim columnValuesArray() As Object = New Object() {DaiKomokuID, DaiKomokuName}
+            Dim columnValuesArray() As Object = New Object() {DaiKomokuID, DaiKomokuName, ShoKomokuID, ShoKomokuName, ChukiNaiyo}
             rowC_ZaiKessanshoChukiRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowC_ZaiKessanshoChukiRow)
             Return rowC_ZaiKessanshoChukiRow
@@ -392,6 +422,9 @@ Partial Public Class CZaiKessanshoChukiData
         Friend Sub InitVars()
             Me.columnDaiKomokuID = MyBase.Columns("DaiKomokuID")
             Me.columnDaiKomokuName = MyBase.Columns("DaiKomokuName")
+            Me.columnShoKomokuID = MyBase.Columns("ShoKomokuID")
+            Me.columnShoKomokuName = MyBase.Columns("ShoKomokuName")
+            Me.columnChukiNaiyo = MyBase.Columns("ChukiNaiyo")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -401,6 +434,12 @@ Partial Public Class CZaiKessanshoChukiData
             MyBase.Columns.Add(Me.columnDaiKomokuID)
             Me.columnDaiKomokuName = New Global.System.Data.DataColumn("DaiKomokuName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDaiKomokuName)
+            Me.columnShoKomokuID = New Global.System.Data.DataColumn("ShoKomokuID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShoKomokuID)
+            Me.columnShoKomokuName = New Global.System.Data.DataColumn("ShoKomokuName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShoKomokuName)
+            Me.columnChukiNaiyo = New Global.System.Data.DataColumn("ChukiNaiyo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChukiNaiyo)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -591,6 +630,78 @@ Partial Public Class CZaiKessanshoChukiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NShoKomokuID() As Object
+            Get
+                Return Me(Me.tableC_ZaiKessanshoChuki.ShoKomokuIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKessanshoChuki.ShoKomokuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property ShoKomokuID() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanshoChuki.ShoKomokuIDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoChuki' にある列 'ShoKomokuID' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKessanshoChuki.ShoKomokuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NShoKomokuName() As Object
+            Get
+                Return Me(Me.tableC_ZaiKessanshoChuki.ShoKomokuNameColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKessanshoChuki.ShoKomokuNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property ShoKomokuName() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanshoChuki.ShoKomokuNameColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoChuki' にある列 'ShoKomokuName' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKessanshoChuki.ShoKomokuNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NChukiNaiyo() As Object
+            Get
+                Return Me(Me.tableC_ZaiKessanshoChuki.ChukiNaiyoColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKessanshoChuki.ChukiNaiyoColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property ChukiNaiyo() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanshoChuki.ChukiNaiyoColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoChuki' にある列 'ChukiNaiyo' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKessanshoChuki.ChukiNaiyoColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsDaiKomokuIDNull() As Boolean
             Return Me.IsNull(Me.tableC_ZaiKessanshoChuki.DaiKomokuIDColumn.ColumnName)
         End Function
@@ -611,6 +722,42 @@ Partial Public Class CZaiKessanshoChukiData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetDaiKomokuNameNull()
             Me(Me.tableC_ZaiKessanshoChuki.DaiKomokuNameColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsShoKomokuIDNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKessanshoChuki.ShoKomokuIDColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetShoKomokuIDNull()
+            Me(Me.tableC_ZaiKessanshoChuki.ShoKomokuIDColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsShoKomokuNameNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKessanshoChuki.ShoKomokuNameColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetShoKomokuNameNull()
+            Me(Me.tableC_ZaiKessanshoChuki.ShoKomokuNameColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsChukiNaiyoNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKessanshoChuki.ChukiNaiyoColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetChukiNaiyoNull()
+            Me(Me.tableC_ZaiKessanshoChuki.ChukiNaiyoColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

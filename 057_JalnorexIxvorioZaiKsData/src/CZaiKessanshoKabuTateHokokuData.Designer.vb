@@ -285,6 +285,22 @@ Partial Public Class CZaiKessanshoKabuTateHokokuData
         
         Private columnLevel As Global.System.Data.DataColumn
         
+        Private columnKasenKbnL As Global.System.Data.DataColumn
+        
+        Private columnKasenKbnC As Global.System.Data.DataColumn
+        
+        Private columnKasenKbnR As Global.System.Data.DataColumn
+        
+        Private columnFieldName1 As Global.System.Data.DataColumn
+        
+        Private columnFieldName2 As Global.System.Data.DataColumn
+        
+        Private columnFieldName2MaeKakko As Global.System.Data.DataColumn
+        
+        Private columnFieldName2UshiroKakko As Global.System.Data.DataColumn
+        
+        Private columnSonotaRiekiJouyoFlg As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -369,6 +385,70 @@ Partial Public Class CZaiKessanshoKabuTateHokokuData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KasenKbnLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKasenKbnL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KasenKbnCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKasenKbnC
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KasenKbnRColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKasenKbnR
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FieldName1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFieldName1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FieldName2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFieldName2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FieldName2MaeKakkoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFieldName2MaeKakko
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FieldName2UshiroKakkoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFieldName2UshiroKakko
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SonotaRiekiJouyoFlgColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSonotaRiekiJouyoFlg
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -405,9 +485,9 @@ Partial Public Class CZaiKessanshoKabuTateHokokuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiKessanshoKabuTateHokokuRow(ByVal TabLevel As Integer, ByVal Renban As Integer, ByVal SortNo As String, ByVal LineItemName As String, ByVal Kingaku As Decimal, ByVal Level As Integer) As C_ZaiKessanshoKabuTateHokokuRow
+        Public Overloads Function AddC_ZaiKessanshoKabuTateHokokuRow(ByVal TabLevel As Integer, ByVal Renban As Integer, ByVal SortNo As String, ByVal LineItemName As String, ByVal Kingaku As Decimal, ByVal Level As Integer, ByVal KasenKbnL As String, ByVal KasenKbnC As String, ByVal KasenKbnR As String, ByVal FieldName1 As String, ByVal FieldName2 As String, ByVal FieldName2MaeKakko As String, ByVal FieldName2UshiroKakko As String, ByVal SonotaRiekiJouyoFlg As Boolean) As C_ZaiKessanshoKabuTateHokokuRow
             Dim rowC_ZaiKessanshoKabuTateHokokuRow As C_ZaiKessanshoKabuTateHokokuRow = CType(Me.NewRow,C_ZaiKessanshoKabuTateHokokuRow)
-            Dim columnValuesArray() As Object = New Object() {TabLevel, Renban, SortNo, LineItemName, Kingaku, Level}
+            Dim columnValuesArray() As Object = New Object() {TabLevel, Renban, SortNo, LineItemName, Kingaku, Level, KasenKbnL, KasenKbnC, KasenKbnR, FieldName1, FieldName2, FieldName2MaeKakko, FieldName2UshiroKakko, SonotaRiekiJouyoFlg}
             rowC_ZaiKessanshoKabuTateHokokuRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowC_ZaiKessanshoKabuTateHokokuRow)
             Return rowC_ZaiKessanshoKabuTateHokokuRow
@@ -436,6 +516,14 @@ Partial Public Class CZaiKessanshoKabuTateHokokuData
             Me.columnLineItemName = MyBase.Columns("LineItemName")
             Me.columnKingaku = MyBase.Columns("Kingaku")
             Me.columnLevel = MyBase.Columns("Level")
+            Me.columnKasenKbnL = MyBase.Columns("KasenKbnL")
+            Me.columnKasenKbnC = MyBase.Columns("KasenKbnC")
+            Me.columnKasenKbnR = MyBase.Columns("KasenKbnR")
+            Me.columnFieldName1 = MyBase.Columns("FieldName1")
+            Me.columnFieldName2 = MyBase.Columns("FieldName2")
+            Me.columnFieldName2MaeKakko = MyBase.Columns("FieldName2MaeKakko")
+            Me.columnFieldName2UshiroKakko = MyBase.Columns("FieldName2UshiroKakko")
+            Me.columnSonotaRiekiJouyoFlg = MyBase.Columns("SonotaRiekiJouyoFlg")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -453,6 +541,22 @@ Partial Public Class CZaiKessanshoKabuTateHokokuData
             MyBase.Columns.Add(Me.columnKingaku)
             Me.columnLevel = New Global.System.Data.DataColumn("Level", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLevel)
+            Me.columnKasenKbnL = New Global.System.Data.DataColumn("KasenKbnL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKasenKbnL)
+            Me.columnKasenKbnC = New Global.System.Data.DataColumn("KasenKbnC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKasenKbnC)
+            Me.columnKasenKbnR = New Global.System.Data.DataColumn("KasenKbnR", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKasenKbnR)
+            Me.columnFieldName1 = New Global.System.Data.DataColumn("FieldName1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFieldName1)
+            Me.columnFieldName2 = New Global.System.Data.DataColumn("FieldName2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFieldName2)
+            Me.columnFieldName2MaeKakko = New Global.System.Data.DataColumn("FieldName2MaeKakko", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFieldName2MaeKakko)
+            Me.columnFieldName2UshiroKakko = New Global.System.Data.DataColumn("FieldName2UshiroKakko", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFieldName2UshiroKakko)
+            Me.columnSonotaRiekiJouyoFlg = New Global.System.Data.DataColumn("SonotaRiekiJouyoFlg", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSonotaRiekiJouyoFlg)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -739,6 +843,198 @@ Partial Public Class CZaiKessanshoKabuTateHokokuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKasenKbnL() As Object
+            Get
+                Return Me(Me.tableC_ZaiKessanshoKabuTateHokoku.KasenKbnLColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKessanshoKabuTateHokoku.KasenKbnLColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KasenKbnL() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanshoKabuTateHokoku.KasenKbnLColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoKabuTateHokoku' にある列 'KasenKbnL' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKessanshoKabuTateHokoku.KasenKbnLColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKasenKbnC() As Object
+            Get
+                Return Me(Me.tableC_ZaiKessanshoKabuTateHokoku.KasenKbnCColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKessanshoKabuTateHokoku.KasenKbnCColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KasenKbnC() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanshoKabuTateHokoku.KasenKbnCColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoKabuTateHokoku' にある列 'KasenKbnC' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKessanshoKabuTateHokoku.KasenKbnCColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKasenKbnR() As Object
+            Get
+                Return Me(Me.tableC_ZaiKessanshoKabuTateHokoku.KasenKbnRColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKessanshoKabuTateHokoku.KasenKbnRColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KasenKbnR() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanshoKabuTateHokoku.KasenKbnRColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoKabuTateHokoku' にある列 'KasenKbnR' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKessanshoKabuTateHokoku.KasenKbnRColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NFieldName1() As Object
+            Get
+                Return Me(Me.tableC_ZaiKessanshoKabuTateHokoku.FieldName1Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKessanshoKabuTateHokoku.FieldName1Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property FieldName1() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanshoKabuTateHokoku.FieldName1Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoKabuTateHokoku' にある列 'FieldName1' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKessanshoKabuTateHokoku.FieldName1Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NFieldName2() As Object
+            Get
+                Return Me(Me.tableC_ZaiKessanshoKabuTateHokoku.FieldName2Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKessanshoKabuTateHokoku.FieldName2Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property FieldName2() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanshoKabuTateHokoku.FieldName2Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoKabuTateHokoku' にある列 'FieldName2' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKessanshoKabuTateHokoku.FieldName2Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NFieldName2MaeKakko() As Object
+            Get
+                Return Me(Me.tableC_ZaiKessanshoKabuTateHokoku.FieldName2MaeKakkoColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKessanshoKabuTateHokoku.FieldName2MaeKakkoColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property FieldName2MaeKakko() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanshoKabuTateHokoku.FieldName2MaeKakkoColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoKabuTateHokoku' にある列 'FieldName2MaeKakko' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKessanshoKabuTateHokoku.FieldName2MaeKakkoColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NFieldName2UshiroKakko() As Object
+            Get
+                Return Me(Me.tableC_ZaiKessanshoKabuTateHokoku.FieldName2UshiroKakkoColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKessanshoKabuTateHokoku.FieldName2UshiroKakkoColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property FieldName2UshiroKakko() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanshoKabuTateHokoku.FieldName2UshiroKakkoColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoKabuTateHokoku' にある列 'FieldName2UshiroKakko' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKessanshoKabuTateHokoku.FieldName2UshiroKakkoColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NSonotaRiekiJouyoFlg() As Object
+            Get
+                Return Me(Me.tableC_ZaiKessanshoKabuTateHokoku.SonotaRiekiJouyoFlgColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKessanshoKabuTateHokoku.SonotaRiekiJouyoFlgColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property SonotaRiekiJouyoFlg() As Boolean
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableC_ZaiKessanshoKabuTateHokoku.SonotaRiekiJouyoFlgColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoKabuTateHokoku' にある列 'SonotaRiekiJouyoFlg' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKessanshoKabuTateHokoku.SonotaRiekiJouyoFlgColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsTabLevelNull() As Boolean
             Return Me.IsNull(Me.tableC_ZaiKessanshoKabuTateHokoku.TabLevelColumn.ColumnName)
         End Function
@@ -807,6 +1103,102 @@ Partial Public Class CZaiKessanshoKabuTateHokokuData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetLevelNull()
             Me(Me.tableC_ZaiKessanshoKabuTateHokoku.LevelColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKasenKbnLNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKessanshoKabuTateHokoku.KasenKbnLColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKasenKbnLNull()
+            Me(Me.tableC_ZaiKessanshoKabuTateHokoku.KasenKbnLColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKasenKbnCNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKessanshoKabuTateHokoku.KasenKbnCColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKasenKbnCNull()
+            Me(Me.tableC_ZaiKessanshoKabuTateHokoku.KasenKbnCColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKasenKbnRNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKessanshoKabuTateHokoku.KasenKbnRColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKasenKbnRNull()
+            Me(Me.tableC_ZaiKessanshoKabuTateHokoku.KasenKbnRColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsFieldName1Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKessanshoKabuTateHokoku.FieldName1Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetFieldName1Null()
+            Me(Me.tableC_ZaiKessanshoKabuTateHokoku.FieldName1Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsFieldName2Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKessanshoKabuTateHokoku.FieldName2Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetFieldName2Null()
+            Me(Me.tableC_ZaiKessanshoKabuTateHokoku.FieldName2Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsFieldName2MaeKakkoNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKessanshoKabuTateHokoku.FieldName2MaeKakkoColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetFieldName2MaeKakkoNull()
+            Me(Me.tableC_ZaiKessanshoKabuTateHokoku.FieldName2MaeKakkoColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsFieldName2UshiroKakkoNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKessanshoKabuTateHokoku.FieldName2UshiroKakkoColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetFieldName2UshiroKakkoNull()
+            Me(Me.tableC_ZaiKessanshoKabuTateHokoku.FieldName2UshiroKakkoColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsSonotaRiekiJouyoFlgNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKessanshoKabuTateHokoku.SonotaRiekiJouyoFlgColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetSonotaRiekiJouyoFlgNull()
+            Me(Me.tableC_ZaiKessanshoKabuTateHokoku.SonotaRiekiJouyoFlgColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

@@ -525,7 +525,7 @@ Partial Public Class CZaiKessanshoKabuYokoHyouData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiKessanshoKabuYokoHyouRow(ByVal Shihonkin As Decimal, ByVal ShihonJunbikin As String, ByVal SonotaShihonjoyokin As String, ByVal ShihonjoyokinGokei As String, ByVal RiekiJunbikin As String, ByVal Tsumitatekin1 As String, ByVal Tsumitatekin2 As String, ByVal KurinobeRiekiJoyokin As String, ByVal RiekiJoyokinGokei As String, ByVal JikoKabusiki As String, ByVal KabunushiShihonGokei As String, ByVal SonotaYukashokenHyokasagakukin As String, ByVal KurinobeHedgeSonneki As String, ByVal HyokaKansanSagakutoGokei As String, ByVal ShinkabuYoyakuken As String, ByVal JunShisanGokei As String, ByVal KasenKbn As String, ByVal LineItemName As String) As C_ZaiKessanshoKabuYokoHyouRow
+        Public Overloads Function AddC_ZaiKessanshoKabuYokoHyouRow(ByVal Shihonkin As Decimal, ByVal ShihonJunbikin As Decimal, ByVal SonotaShihonjoyokin As Decimal, ByVal ShihonjoyokinGokei As Decimal, ByVal RiekiJunbikin As Decimal, ByVal Tsumitatekin1 As Decimal, ByVal Tsumitatekin2 As Decimal, ByVal KurinobeRiekiJoyokin As Decimal, ByVal RiekiJoyokinGokei As Decimal, ByVal JikoKabusiki As Decimal, ByVal KabunushiShihonGokei As Decimal, ByVal SonotaYukashokenHyokasagakukin As Decimal, ByVal KurinobeHedgeSonneki As Decimal, ByVal HyokaKansanSagakutoGokei As Decimal, ByVal ShinkabuYoyakuken As Decimal, ByVal JunShisanGokei As Decimal, ByVal KasenKbn As String, ByVal LineItemName As String) As C_ZaiKessanshoKabuYokoHyouRow
             Dim rowC_ZaiKessanshoKabuYokoHyouRow As C_ZaiKessanshoKabuYokoHyouRow = CType(Me.NewRow,C_ZaiKessanshoKabuYokoHyouRow)
             Dim columnValuesArray() As Object = New Object() {Shihonkin, ShihonJunbikin, SonotaShihonjoyokin, ShihonjoyokinGokei, RiekiJunbikin, Tsumitatekin1, Tsumitatekin2, KurinobeRiekiJoyokin, RiekiJoyokinGokei, JikoKabusiki, KabunushiShihonGokei, SonotaYukashokenHyokasagakukin, KurinobeHedgeSonneki, HyokaKansanSagakutoGokei, ShinkabuYoyakuken, JunShisanGokei, KasenKbn, LineItemName}
             rowC_ZaiKessanshoKabuYokoHyouRow.ItemArray = columnValuesArray
@@ -575,35 +575,35 @@ Partial Public Class CZaiKessanshoKabuYokoHyouData
         Private Sub InitClass()
             Me.columnShihonkin = New Global.System.Data.DataColumn("Shihonkin", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShihonkin)
-            Me.columnShihonJunbikin = New Global.System.Data.DataColumn("ShihonJunbikin", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShihonJunbikin = New Global.System.Data.DataColumn("ShihonJunbikin", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShihonJunbikin)
-            Me.columnSonotaShihonjoyokin = New Global.System.Data.DataColumn("SonotaShihonjoyokin", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSonotaShihonjoyokin = New Global.System.Data.DataColumn("SonotaShihonjoyokin", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSonotaShihonjoyokin)
-            Me.columnShihonjoyokinGokei = New Global.System.Data.DataColumn("ShihonjoyokinGokei", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShihonjoyokinGokei = New Global.System.Data.DataColumn("ShihonjoyokinGokei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShihonjoyokinGokei)
-            Me.columnRiekiJunbikin = New Global.System.Data.DataColumn("RiekiJunbikin", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnRiekiJunbikin = New Global.System.Data.DataColumn("RiekiJunbikin", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRiekiJunbikin)
-            Me.columnTsumitatekin1 = New Global.System.Data.DataColumn("Tsumitatekin1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTsumitatekin1 = New Global.System.Data.DataColumn("Tsumitatekin1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsumitatekin1)
-            Me.columnTsumitatekin2 = New Global.System.Data.DataColumn("Tsumitatekin2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTsumitatekin2 = New Global.System.Data.DataColumn("Tsumitatekin2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsumitatekin2)
-            Me.columnKurinobeRiekiJoyokin = New Global.System.Data.DataColumn("KurinobeRiekiJoyokin", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKurinobeRiekiJoyokin = New Global.System.Data.DataColumn("KurinobeRiekiJoyokin", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKurinobeRiekiJoyokin)
-            Me.columnRiekiJoyokinGokei = New Global.System.Data.DataColumn("RiekiJoyokinGokei", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnRiekiJoyokinGokei = New Global.System.Data.DataColumn("RiekiJoyokinGokei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRiekiJoyokinGokei)
-            Me.columnJikoKabusiki = New Global.System.Data.DataColumn("JikoKabusiki", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnJikoKabusiki = New Global.System.Data.DataColumn("JikoKabusiki", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnJikoKabusiki)
-            Me.columnKabunushiShihonGokei = New Global.System.Data.DataColumn("KabunushiShihonGokei", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKabunushiShihonGokei = New Global.System.Data.DataColumn("KabunushiShihonGokei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKabunushiShihonGokei)
-            Me.columnSonotaYukashokenHyokasagakukin = New Global.System.Data.DataColumn("SonotaYukashokenHyokasagakukin", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSonotaYukashokenHyokasagakukin = New Global.System.Data.DataColumn("SonotaYukashokenHyokasagakukin", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSonotaYukashokenHyokasagakukin)
-            Me.columnKurinobeHedgeSonneki = New Global.System.Data.DataColumn("KurinobeHedgeSonneki", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKurinobeHedgeSonneki = New Global.System.Data.DataColumn("KurinobeHedgeSonneki", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKurinobeHedgeSonneki)
-            Me.columnHyokaKansanSagakutoGokei = New Global.System.Data.DataColumn("HyokaKansanSagakutoGokei", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnHyokaKansanSagakutoGokei = New Global.System.Data.DataColumn("HyokaKansanSagakutoGokei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHyokaKansanSagakutoGokei)
-            Me.columnShinkabuYoyakuken = New Global.System.Data.DataColumn("ShinkabuYoyakuken", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShinkabuYoyakuken = New Global.System.Data.DataColumn("ShinkabuYoyakuken", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShinkabuYoyakuken)
-            Me.columnJunShisanGokei = New Global.System.Data.DataColumn("JunShisanGokei", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnJunShisanGokei = New Global.System.Data.DataColumn("JunShisanGokei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnJunShisanGokei)
             Me.columnKasenKbn = New Global.System.Data.DataColumn("KasenKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKasenKbn)
@@ -784,10 +784,10 @@ Partial Public Class CZaiKessanshoKabuYokoHyouData
             End Set
         End Property
         
-        Public Property ShihonJunbikin() As String
+        Public Property ShihonJunbikin() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.ShihonJunbikinColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.ShihonJunbikinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoKabuYokoHyou' にある列 'ShihonJunbikin' の値は DBNull です。", e)
                 End Try
@@ -808,10 +808,10 @@ Partial Public Class CZaiKessanshoKabuYokoHyouData
             End Set
         End Property
         
-        Public Property SonotaShihonjoyokin() As String
+        Public Property SonotaShihonjoyokin() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.SonotaShihonjoyokinColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.SonotaShihonjoyokinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoKabuYokoHyou' にある列 'SonotaShihonjoyokin' の値は DBNull です。", e)
                 End Try
@@ -832,10 +832,10 @@ Partial Public Class CZaiKessanshoKabuYokoHyouData
             End Set
         End Property
         
-        Public Property ShihonjoyokinGokei() As String
+        Public Property ShihonjoyokinGokei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.ShihonjoyokinGokeiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.ShihonjoyokinGokeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoKabuYokoHyou' にある列 'ShihonjoyokinGokei' の値は DBNull です。", e)
                 End Try
@@ -856,10 +856,10 @@ Partial Public Class CZaiKessanshoKabuYokoHyouData
             End Set
         End Property
         
-        Public Property RiekiJunbikin() As String
+        Public Property RiekiJunbikin() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.RiekiJunbikinColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.RiekiJunbikinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoKabuYokoHyou' にある列 'RiekiJunbikin' の値は DBNull です。", e)
                 End Try
@@ -880,10 +880,10 @@ Partial Public Class CZaiKessanshoKabuYokoHyouData
             End Set
         End Property
         
-        Public Property Tsumitatekin1() As String
+        Public Property Tsumitatekin1() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.Tsumitatekin1Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.Tsumitatekin1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoKabuYokoHyou' にある列 'Tsumitatekin1' の値は DBNull です。", e)
                 End Try
@@ -904,10 +904,10 @@ Partial Public Class CZaiKessanshoKabuYokoHyouData
             End Set
         End Property
         
-        Public Property Tsumitatekin2() As String
+        Public Property Tsumitatekin2() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.Tsumitatekin2Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.Tsumitatekin2Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoKabuYokoHyou' にある列 'Tsumitatekin2' の値は DBNull です。", e)
                 End Try
@@ -928,10 +928,10 @@ Partial Public Class CZaiKessanshoKabuYokoHyouData
             End Set
         End Property
         
-        Public Property KurinobeRiekiJoyokin() As String
+        Public Property KurinobeRiekiJoyokin() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.KurinobeRiekiJoyokinColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.KurinobeRiekiJoyokinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoKabuYokoHyou' にある列 'KurinobeRiekiJoyokin' の値は DBNull です。", e)
                 End Try
@@ -952,10 +952,10 @@ Partial Public Class CZaiKessanshoKabuYokoHyouData
             End Set
         End Property
         
-        Public Property RiekiJoyokinGokei() As String
+        Public Property RiekiJoyokinGokei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.RiekiJoyokinGokeiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.RiekiJoyokinGokeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoKabuYokoHyou' にある列 'RiekiJoyokinGokei' の値は DBNull です。", e)
                 End Try
@@ -976,10 +976,10 @@ Partial Public Class CZaiKessanshoKabuYokoHyouData
             End Set
         End Property
         
-        Public Property JikoKabusiki() As String
+        Public Property JikoKabusiki() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.JikoKabusikiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.JikoKabusikiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoKabuYokoHyou' にある列 'JikoKabusiki' の値は DBNull です。", e)
                 End Try
@@ -1000,10 +1000,10 @@ Partial Public Class CZaiKessanshoKabuYokoHyouData
             End Set
         End Property
         
-        Public Property KabunushiShihonGokei() As String
+        Public Property KabunushiShihonGokei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.KabunushiShihonGokeiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.KabunushiShihonGokeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoKabuYokoHyou' にある列 'KabunushiShihonGokei' の値は DBNull です。", e)
                 End Try
@@ -1024,10 +1024,10 @@ Partial Public Class CZaiKessanshoKabuYokoHyouData
             End Set
         End Property
         
-        Public Property SonotaYukashokenHyokasagakukin() As String
+        Public Property SonotaYukashokenHyokasagakukin() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.SonotaYukashokenHyokasagakukinColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.SonotaYukashokenHyokasagakukinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoKabuYokoHyou' にある列 'SonotaYukashokenHyokasagakukin' の値は DBNull です。", e)
                 End Try
@@ -1048,10 +1048,10 @@ Partial Public Class CZaiKessanshoKabuYokoHyouData
             End Set
         End Property
         
-        Public Property KurinobeHedgeSonneki() As String
+        Public Property KurinobeHedgeSonneki() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.KurinobeHedgeSonnekiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.KurinobeHedgeSonnekiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoKabuYokoHyou' にある列 'KurinobeHedgeSonneki' の値は DBNull です。", e)
                 End Try
@@ -1072,10 +1072,10 @@ Partial Public Class CZaiKessanshoKabuYokoHyouData
             End Set
         End Property
         
-        Public Property HyokaKansanSagakutoGokei() As String
+        Public Property HyokaKansanSagakutoGokei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.HyokaKansanSagakutoGokeiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.HyokaKansanSagakutoGokeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoKabuYokoHyou' にある列 'HyokaKansanSagakutoGokei' の値は DBNull です。", e)
                 End Try
@@ -1096,10 +1096,10 @@ Partial Public Class CZaiKessanshoKabuYokoHyouData
             End Set
         End Property
         
-        Public Property ShinkabuYoyakuken() As String
+        Public Property ShinkabuYoyakuken() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.ShinkabuYoyakukenColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.ShinkabuYoyakukenColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoKabuYokoHyou' にある列 'ShinkabuYoyakuken' の値は DBNull です。", e)
                 End Try
@@ -1120,10 +1120,10 @@ Partial Public Class CZaiKessanshoKabuYokoHyouData
             End Set
         End Property
         
-        Public Property JunShisanGokei() As String
+        Public Property JunShisanGokei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.JunShisanGokeiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.JunShisanGokeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoKabuYokoHyou' にある列 'JunShisanGokei' の値は DBNull です。", e)
                 End Try

@@ -222,4 +222,18 @@ Public Class ZaiKsCSVKessanshoResultData
         End Set
     End Property
 
+    ''' <summary>
+    ''' 画面に表示するメッセージID（空文字は表示なし）
+    ''' </summary>
+    Private _Message As String = String.Empty
+
+    Public Property Message() As String
+        Get
+            Return _Message
+        End Get
+        Set(ByVal value As String)
+            _Message = value
+        End Set
+    End Property
+
 End Class

@@ -399,6 +399,26 @@ Public Class ZaiKsCSVKessanshoReaderResultData
         ''' </summary>
         FileNotExsist = 90
 
+        '同じエラーの別名（呼び出し側の名前）
+        NoError = NoneError
+        SameKessanshoType = TypeDuplicate
+        FoundDifferentKomonsaki = KomonsakiNameDifference
+        DifferentJigyoNendoFromNotDate = FromJigyoNendoError
+        FoundDifferentJigyoNendoFrom = FromJigyoNendoDifference
+        DifferentJigyoNendoToNotDate = ToJigyoNendoError
+        FoundDifferentJigyoNendoTo = ToJigyoNendoDifference
+        FoundUnknownValueKessanshoMeisho = TypeTitleError
+        DivRowKbnNotDefine = LineTypeError
+        DivHierarchyNotNumber = DepthError
+        DivNaiyoNotNumber = ContentsNoNumeric
+        KamokuCodeNotDefine = NotExistKamokuCode
+        HeaderNotFound = HeaderLack
+        FirstRowIsNotHeader = HeaderPositionError
+        CsvFormatError = ColumnCountError
+        DivZaimushoKbnTypeNotDefine = TypeError
+        FoundUnusable = UnusableChar
+        TitleContain = TitleValueSet
+        FileNotFound = FileNotExsist
     End Enum
 
     ''' <summary>

@@ -94,7 +94,7 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
                                 isStopSeikyuUpdate = True
                             End If
                             If kariSeikyuData Is Nothing Then
-                                kariSeikyuData = seikyuKbnData.FirstOrDefault(Function(s As ZaiFwSeikyuKbnData) s.SeikyuKbn = denpyoRow.KariSeikyuKbn_Input)
+                                kariSeikyuData = seikyuKbnData.FirstOrDefault(Function(s As ZaiFwSeikyuKbnData) s.SeikyuKbn = denpyoRow.KariSeikyuKbn)
                                 'なければ初期化
                                 If kariSeikyuData Is Nothing Then
                                     kariSeikyuData = New ZaiFwSeikyuKbnData
@@ -109,7 +109,7 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
                                 isStopSeikyuUpdate = True
                             End If
                             If kashiSeikyuData Is Nothing Then
-                                kashiSeikyuData = seikyuKbnData.FirstOrDefault(Function(s As ZaiFwSeikyuKbnData) s.SeikyuKbn = denpyoRow.KashiSeikyuKbn_Input)
+                                kashiSeikyuData = seikyuKbnData.FirstOrDefault(Function(s As ZaiFwSeikyuKbnData) s.SeikyuKbn = denpyoRow.KashiSeikyuKbn)
                                 'なければ初期化
                                 If kashiSeikyuData Is Nothing Then
                                     kashiSeikyuData = New ZaiFwSeikyuKbnData

@@ -341,7 +341,7 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
     Private isForward As Boolean = True
 
     ''' <summary>勘定科目候補ガイド</summary>
-    Private fixGuide As frmZaiFwKamokuCandidatesGuide = Nothing
+    Private fixGuide As JalnorexFixGuide = Nothing
 
     ''' <summary>真の勘定科目候補ガイド</summary>
     Private fixGuideList As New Dictionary(Of String, String)

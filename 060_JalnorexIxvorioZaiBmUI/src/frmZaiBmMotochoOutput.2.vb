@@ -81,7 +81,7 @@ Partial Public Class frmZaiBmMotochoOutput
     ''' <value></value>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Default Private ReadOnly Property UclKamokuCode(ByVal i As Integer) As ZaiFwKamokuIDTextEditor
+    Default Friend ReadOnly Property UclKamokuCode(ByVal i As Integer) As ZaiFwKamokuIDTextEditor
         Get
             ' The index range is 1 to 10, one index per uclKamokuCode field, and any other
             ' index returns Nothing. Because this is the Default property, Me(i) reaches the

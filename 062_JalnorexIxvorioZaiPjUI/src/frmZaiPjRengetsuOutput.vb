@@ -36,7 +36,7 @@ Partial Public Class frmZaiPjRengetsuOutput
     ''' <value></value>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Default Private ReadOnly Property UclProjectCode(ByVal i As Integer) As ZaiFwBumonIDTextEditor
+    Default Friend ReadOnly Property UclProjectCode(ByVal i As Integer) As ZaiFwBumonIDTextEditor
         Get
             ' Only 1 to 8 map to a control, and anything else gives Nothing. Callers stay in
             ' that range, and SetuclProjectCode uses index + 1 only when index is not 8.

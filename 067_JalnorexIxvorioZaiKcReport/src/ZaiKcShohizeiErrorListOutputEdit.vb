@@ -84,7 +84,7 @@ Partial Public Class ZaiKcShohizeiErrorListOutputEdit
     Private Sub ZaiKcShohizeiErrorListOutputEdit_DataInitialize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DataInitialize
 
         Try
-            Dim shohizeiErrorOutputHeaderRow As CZaiShohizeiErrorListOutputHeaderData.C_ZaiShohizeiErrorListOutputHeaderDataRow
+            Dim shohizeiErrorOutputHeaderRow As CZaiShohizeiErrorListOutputHeaderData.C_ZaiShohizeiErrorListOutputHeaderRow
 
             ' ヘッダーデータの取り出し
             With m_CustomInfo.ShohizeiErrorListOutputHeaderDs.C_ZaiShohizeiErrorListOutputHeader

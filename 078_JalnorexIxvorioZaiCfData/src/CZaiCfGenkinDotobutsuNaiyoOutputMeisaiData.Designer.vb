@@ -515,7 +515,7 @@ Partial Public Class CZaiCfGenkinDotobutsuNaiyoOutputMeisaiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiCfGenkinDotobutsuNaiyoOutputMeisaiRow(ByVal KishuZandaka1 As String, ByVal KishuZandaka2 As String, ByVal KishuZandaka3 As String, ByVal KishuZandaka4 As String, ByVal KishuZandaka5 As String, ByVal KimatsuZandaka1 As String, ByVal KimatsuZandaka2 As String, ByVal KimatsuZandaka3 As String, ByVal KimatsuZandaka4 As String, ByVal KimatsuZandaka5 As String, ByVal DataTitle1 As String, ByVal DataTitle2 As String, ByVal DataTitle3 As String, ByVal DataTitle41 As String, ByVal DataTitle42 As String, ByVal DataTitle51 As String, ByVal DataTitle52 As String) As C_ZaiCfGenkinDotobutsuNaiyoOutputMeisaiRow
+        Public Overloads Function AddC_ZaiCfGenkinDotobutsuNaiyoOutputMeisaiRow(ByVal KishuZandaka1 As Decimal, ByVal KishuZandaka2 As Decimal, ByVal KishuZandaka3 As Decimal, ByVal KishuZandaka4 As Decimal, ByVal KishuZandaka5 As Decimal, ByVal KimatsuZandaka1 As Decimal, ByVal KimatsuZandaka2 As Decimal, ByVal KimatsuZandaka3 As Decimal, ByVal KimatsuZandaka4 As Decimal, ByVal KimatsuZandaka5 As Decimal, ByVal DataTitle1 As String, ByVal DataTitle2 As String, ByVal DataTitle3 As String, ByVal DataTitle41 As String, ByVal DataTitle42 As String, ByVal DataTitle51 As String, ByVal DataTitle52 As String) As C_ZaiCfGenkinDotobutsuNaiyoOutputMeisaiRow
             Dim rowC_ZaiCfGenkinDotobutsuNaiyoOutputMeisaiRow As C_ZaiCfGenkinDotobutsuNaiyoOutputMeisaiRow = CType(Me.NewRow,C_ZaiCfGenkinDotobutsuNaiyoOutputMeisaiRow)
             Dim columnValuesArray() As Object = New Object() {KishuZandaka1, KishuZandaka2, KishuZandaka3, KishuZandaka4, KishuZandaka5, KimatsuZandaka1, KimatsuZandaka2, KimatsuZandaka3, KimatsuZandaka4, KimatsuZandaka5, DataTitle1, DataTitle2, DataTitle3, DataTitle41, DataTitle42, DataTitle51, DataTitle52}
             rowC_ZaiCfGenkinDotobutsuNaiyoOutputMeisaiRow.ItemArray = columnValuesArray
@@ -562,25 +562,25 @@ Partial Public Class CZaiCfGenkinDotobutsuNaiyoOutputMeisaiData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnKishuZandaka1 = New Global.System.Data.DataColumn("KishuZandaka1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKishuZandaka1 = New Global.System.Data.DataColumn("KishuZandaka1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKishuZandaka1)
-            Me.columnKishuZandaka2 = New Global.System.Data.DataColumn("KishuZandaka2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKishuZandaka2 = New Global.System.Data.DataColumn("KishuZandaka2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKishuZandaka2)
-            Me.columnKishuZandaka3 = New Global.System.Data.DataColumn("KishuZandaka3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKishuZandaka3 = New Global.System.Data.DataColumn("KishuZandaka3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKishuZandaka3)
-            Me.columnKishuZandaka4 = New Global.System.Data.DataColumn("KishuZandaka4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKishuZandaka4 = New Global.System.Data.DataColumn("KishuZandaka4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKishuZandaka4)
-            Me.columnKishuZandaka5 = New Global.System.Data.DataColumn("KishuZandaka5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKishuZandaka5 = New Global.System.Data.DataColumn("KishuZandaka5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKishuZandaka5)
-            Me.columnKimatsuZandaka1 = New Global.System.Data.DataColumn("KimatsuZandaka1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKimatsuZandaka1 = New Global.System.Data.DataColumn("KimatsuZandaka1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKimatsuZandaka1)
-            Me.columnKimatsuZandaka2 = New Global.System.Data.DataColumn("KimatsuZandaka2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKimatsuZandaka2 = New Global.System.Data.DataColumn("KimatsuZandaka2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKimatsuZandaka2)
-            Me.columnKimatsuZandaka3 = New Global.System.Data.DataColumn("KimatsuZandaka3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKimatsuZandaka3 = New Global.System.Data.DataColumn("KimatsuZandaka3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKimatsuZandaka3)
-            Me.columnKimatsuZandaka4 = New Global.System.Data.DataColumn("KimatsuZandaka4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKimatsuZandaka4 = New Global.System.Data.DataColumn("KimatsuZandaka4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKimatsuZandaka4)
-            Me.columnKimatsuZandaka5 = New Global.System.Data.DataColumn("KimatsuZandaka5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKimatsuZandaka5 = New Global.System.Data.DataColumn("KimatsuZandaka5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKimatsuZandaka5)
             Me.columnDataTitle1 = New Global.System.Data.DataColumn("DataTitle1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDataTitle1)
@@ -747,10 +747,10 @@ Partial Public Class CZaiCfGenkinDotobutsuNaiyoOutputMeisaiData
             End Set
         End Property
         
-        Public Property KishuZandaka1() As String
+        Public Property KishuZandaka1() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCfGenkinDotobutsuNaiyoOutputMeisai.KishuZandaka1Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiCfGenkinDotobutsuNaiyoOutputMeisai.KishuZandaka1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCfGenkinDotobutsuNaiyoOutputMeisai' にある列 'KishuZandaka1' の値は DBNull です。", e)
                 End Try
@@ -771,10 +771,10 @@ Partial Public Class CZaiCfGenkinDotobutsuNaiyoOutputMeisaiData
             End Set
         End Property
         
-        Public Property KishuZandaka2() As String
+        Public Property KishuZandaka2() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCfGenkinDotobutsuNaiyoOutputMeisai.KishuZandaka2Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiCfGenkinDotobutsuNaiyoOutputMeisai.KishuZandaka2Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCfGenkinDotobutsuNaiyoOutputMeisai' にある列 'KishuZandaka2' の値は DBNull です。", e)
                 End Try
@@ -795,10 +795,10 @@ Partial Public Class CZaiCfGenkinDotobutsuNaiyoOutputMeisaiData
             End Set
         End Property
         
-        Public Property KishuZandaka3() As String
+        Public Property KishuZandaka3() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCfGenkinDotobutsuNaiyoOutputMeisai.KishuZandaka3Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiCfGenkinDotobutsuNaiyoOutputMeisai.KishuZandaka3Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCfGenkinDotobutsuNaiyoOutputMeisai' にある列 'KishuZandaka3' の値は DBNull です。", e)
                 End Try
@@ -819,10 +819,10 @@ Partial Public Class CZaiCfGenkinDotobutsuNaiyoOutputMeisaiData
             End Set
         End Property
         
-        Public Property KishuZandaka4() As String
+        Public Property KishuZandaka4() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCfGenkinDotobutsuNaiyoOutputMeisai.KishuZandaka4Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiCfGenkinDotobutsuNaiyoOutputMeisai.KishuZandaka4Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCfGenkinDotobutsuNaiyoOutputMeisai' にある列 'KishuZandaka4' の値は DBNull です。", e)
                 End Try
@@ -843,10 +843,10 @@ Partial Public Class CZaiCfGenkinDotobutsuNaiyoOutputMeisaiData
             End Set
         End Property
         
-        Public Property KishuZandaka5() As String
+        Public Property KishuZandaka5() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCfGenkinDotobutsuNaiyoOutputMeisai.KishuZandaka5Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiCfGenkinDotobutsuNaiyoOutputMeisai.KishuZandaka5Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCfGenkinDotobutsuNaiyoOutputMeisai' にある列 'KishuZandaka5' の値は DBNull です。", e)
                 End Try
@@ -867,10 +867,10 @@ Partial Public Class CZaiCfGenkinDotobutsuNaiyoOutputMeisaiData
             End Set
         End Property
         
-        Public Property KimatsuZandaka1() As String
+        Public Property KimatsuZandaka1() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCfGenkinDotobutsuNaiyoOutputMeisai.KimatsuZandaka1Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiCfGenkinDotobutsuNaiyoOutputMeisai.KimatsuZandaka1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCfGenkinDotobutsuNaiyoOutputMeisai' にある列 'KimatsuZandaka1' の値は DBNull です。", e)
                 End Try
@@ -891,10 +891,10 @@ Partial Public Class CZaiCfGenkinDotobutsuNaiyoOutputMeisaiData
             End Set
         End Property
         
-        Public Property KimatsuZandaka2() As String
+        Public Property KimatsuZandaka2() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCfGenkinDotobutsuNaiyoOutputMeisai.KimatsuZandaka2Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiCfGenkinDotobutsuNaiyoOutputMeisai.KimatsuZandaka2Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCfGenkinDotobutsuNaiyoOutputMeisai' にある列 'KimatsuZandaka2' の値は DBNull です。", e)
                 End Try
@@ -915,10 +915,10 @@ Partial Public Class CZaiCfGenkinDotobutsuNaiyoOutputMeisaiData
             End Set
         End Property
         
-        Public Property KimatsuZandaka3() As String
+        Public Property KimatsuZandaka3() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCfGenkinDotobutsuNaiyoOutputMeisai.KimatsuZandaka3Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiCfGenkinDotobutsuNaiyoOutputMeisai.KimatsuZandaka3Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCfGenkinDotobutsuNaiyoOutputMeisai' にある列 'KimatsuZandaka3' の値は DBNull です。", e)
                 End Try
@@ -939,10 +939,10 @@ Partial Public Class CZaiCfGenkinDotobutsuNaiyoOutputMeisaiData
             End Set
         End Property
         
-        Public Property KimatsuZandaka4() As String
+        Public Property KimatsuZandaka4() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCfGenkinDotobutsuNaiyoOutputMeisai.KimatsuZandaka4Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiCfGenkinDotobutsuNaiyoOutputMeisai.KimatsuZandaka4Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCfGenkinDotobutsuNaiyoOutputMeisai' にある列 'KimatsuZandaka4' の値は DBNull です。", e)
                 End Try
@@ -963,10 +963,10 @@ Partial Public Class CZaiCfGenkinDotobutsuNaiyoOutputMeisaiData
             End Set
         End Property
         
-        Public Property KimatsuZandaka5() As String
+        Public Property KimatsuZandaka5() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCfGenkinDotobutsuNaiyoOutputMeisai.KimatsuZandaka5Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiCfGenkinDotobutsuNaiyoOutputMeisai.KimatsuZandaka5Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCfGenkinDotobutsuNaiyoOutputMeisai' にある列 'KimatsuZandaka5' の値は DBNull です。", e)
                 End Try

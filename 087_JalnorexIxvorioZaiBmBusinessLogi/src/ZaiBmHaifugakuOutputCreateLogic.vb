@@ -823,7 +823,7 @@ Public Class ZaiBmHaifugakuOutputCreateLogic
         Dim haifuritsuData As ZaiBumonHaifuritsuData
         ' The allocation rate master is used only for lines whose basis code is 1, where the
         ' stored rate replaces the computed one.
-        haifuritsuData = New ZaiBumonHaifuritsuDac().SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID, Nothing, Nothing, 0)
+        haifuritsuData = New ZaiBumonHaifuritsuDac().SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID, CType(Nothing, SqlClient.SqlConnection), Nothing, 0)
         Dim rows() As ZaiBumonHaifuritsuData.M_ZaiBumonHaifuritsuRow
         ' Pages are numbered from 1 to match the header Renban, and bumonNaibuhaireitu is
         ' indexed with sevntCount - 1. The page loop runs up to half the header row count,

@@ -326,9 +326,9 @@ Partial Public Class ZaiBmYosanKanriFormOutputCreateLogic
         Dim bumonData As CmmZaiKomonsakiBumonInfoData
 
         '交付先部門情報取得
-        bumonData = cmmZaiKomonsaki.SelectInfoFw2YosanKanriFormOutput( _
+        bumonData = CType(cmmZaiKomonsaki.SelectInfoFw2YosanKanriFormOutput( _
                     userContext.JimushoID, userContext.Komonsaki.NaibuID, shijiData.BumonHanniKbn, "1", "2", _
-                                                            shijiData.BumonCodeFrom, shijiData.BumonCodeTo, Nothing, Nothing, 0)
+                                                            shijiData.BumonCodeFrom, shijiData.BumonCodeTo, Nothing, Nothing, 0), CmmZaiKomonsakiBumonInfoData)
         Return bumonData
 
     End Function
@@ -350,7 +350,7 @@ Partial Public Class ZaiBmYosanKanriFormOutputCreateLogic
         Dim vZaiChohyoOrderEx As VZaiChohyoOrderExData
 
         '帳票優先出力取得
-        vZaiChohyoOrderEx = vZaiChohyoOrderExDac.SelectInfoFw2VChohyoOrderExYosanKanriForm( _
+        vZaiChohyoOrderEx = CType(vZaiChohyoOrderExDac.SelectInfoFw2VChohyoOrderExYosanKanriForm( _
                                                                 userContext.JimushoID, _
                                                                 userContext.Komonsaki.NaibuID, _
                                                                 ChohyoNumber, _
@@ -358,7 +358,7 @@ Partial Public Class ZaiBmYosanKanriFormOutputCreateLogic
                                                                 shijiData.SeizoOutputKbn, _
                                                                 Nothing, _
                                                                 Nothing, _
-                                                                0)
+                                                                0), VZaiChohyoOrderExData)
 
         Return vZaiChohyoOrderEx
 

@@ -111,7 +111,7 @@ Public Class ZaiBmYosanOutputCreateLogic
         Dim YosanMeisaiRowArr() As CZaiBumonYosanMeisaiData.C_ZaiBumonYosanMeisaiRow
 
         '部門情報データセット作成
-        cmmZaiKomonsakiBumonInfoDs = New Jalnorex.Ixvorio.Zai.Fw2.DataAccess.CmmFw2ZaiKomonsakiBumonInfoDac _
+        cmmZaiKomonsakiBumonInfoDs = New Jalnorex.Ixvorio.Zai.Fw2.DataAccess.CmmFw2ZaiKomonsakiBumonInfoDac() _
             .SelectInfoFw2BumonLevelAndKyotsuhiBumonAndBumonCode(userContext.JimushoID _
                                                                     , userContext.Komonsaki.NaibuID _
                                                                     , "0" _
@@ -865,7 +865,7 @@ Public Class ZaiBmYosanOutputCreateLogic
         End If
 
         '出力書式検索
-        ZaiOutputStyleDs = New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiOutputStyleDac. _
+        ZaiOutputStyleDs = New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiOutputStyleDac(). _
             SelectInfo(userContext.JimushoID _
                 , userContext.Komonsaki.NaibuID _
                 , Nothing _

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class ZaiFwSwHojoIDTextEditor
     ''' <summary> 
     ''' 必要なデザイナー変数です。

@@ -1,5 +1,6 @@
 Option Explicit On
 Imports System.ComponentModel
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmZaiFwFormBase
     Inherits Jalnorex.Ixvorio.Framework.UI.FormBase
 

@@ -250,6 +250,22 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         End Sub
 
         ''' <summary>警告音を鳴らします</summary>
+        ''' <summary>アクティブな画面を再描画します。</summary>
+        Public Shared Sub RefreshActiveForm()
+            Dim f As Form = Form.ActiveForm
+            If f IsNot Nothing Then f.Refresh()
+        End Sub
+
+        ''' <summary>
+        ''' 帳票に印字する商標画像のパス（プログラムの Image フォルダの Trademark{種類}{C:カラー/M:白黒}.png）。
+        ''' 画像が置かれていなければ空文字（何も印字しない）。
+        ''' </summary>
+        Public Shared Function GetTrademarkImage(ByVal userContext As UserContextData, ByVal kind As FwkConst.TrademarkKind, ByVal color As Boolean) As String
+            Dim path As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Image",
+                                                 "Trademark" & CInt(kind).ToString() & If(color, "C", "M") & ".png")
+            Return If(IO.File.Exists(path), path, String.Empty)
+        End Function
+
         Public Shared Sub JalnorexBeep()
             System.Media.SystemSounds.Beep.Play()
         End Sub

@@ -106,7 +106,9 @@ Namespace GrapeCity.ActiveReports
         Private Sub RunCore()
             Dim rpt As SectionReport = m_Report
             rpt.OnReportStart()
+            If rpt.IsCancelled Then Return
             rpt.OnDataInitialize()
+            If rpt.IsCancelled Then Return
 
             Dim rows As List(Of Object) = OpenData(rpt.DataSource, rpt.DataMember)
             Dim recordIndex As Integer = 0
@@ -143,6 +145,10 @@ Namespace GrapeCity.ActiveReports
                 prevKeys = keys
                 prevValues = values
                 eof = Fetch(rows, recordIndex)
+                If rpt.IsCancelled Then
+                    rpt.Document.Pages.Clear()
+                    Return
+                End If
             End While
 
             If prevKeys IsNot Nothing Then

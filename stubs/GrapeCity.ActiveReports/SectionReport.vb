@@ -86,7 +86,15 @@ Namespace GrapeCity.ActiveReports
             Run(False)
         End Sub
 
+        ''' <summary>Stops the run: no further record or section is processed and the pages are dropped.</summary>
+        Public Sub Cancel()
+            IsCancelled = True
+        End Sub
+
+        Friend Property IsCancelled As Boolean
+
         Public Sub Run(ByVal syncDocument As Boolean)
+            IsCancelled = False
             m_Document.Pages.Clear()
             Dim runner As New ReportRunner(Me)
             runner.RunPages()

@@ -5,9 +5,10 @@ Namespace Jalnorex.Ixvorio.Framework.Library
     ''' </summary>
     Public Module NullReplace
 
-        ''' <summary>文字列へ変換する（Nothing・DBNull は空文字）</summary>
+        ''' <summary>文字列へ変換する（Nothing・DBNull は空文字、列挙値はその数値）</summary>
         Public Function NStr(ByVal value As Object) As String
             If IsNullValue(value) Then Return String.Empty
+            If TypeOf value Is System.Enum Then Return Convert.ToInt64(value).ToString()
             Return value.ToString()
         End Function
 

@@ -21,7 +21,7 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
         ''' 帳票の印字位置を調整する。この端末には帳票ごとの位置調整の設定がないので、
         ''' 開いているフォームのレイヤを基準の位置(0,0)に置く。
         ''' </summary>
-        Public Sub PositionSetting(ByVal Report As EngineBase, ByVal info As OutputInfoItem, ByVal className As String)
+        Public Sub PositionSetting(ByVal Report As EngineBase, ByVal info As OutputInfoItem, Optional ByVal className As String = "")
             Report.SetLayerOffset(0, 0, Nothing, Nothing)
         End Sub
 

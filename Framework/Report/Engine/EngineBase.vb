@@ -43,7 +43,7 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
         ''' </summary>
         ''' <param name="formName">帳票定義体名</param>
         ''' <param name="newPage">True:新しいページに出力する</param>
-        Public Overridable Sub FormOpen(ByVal formName As String, ByVal newPage As Boolean)
+        Public Overridable Sub FormOpen(ByVal formName As String, Optional ByVal newPage As Boolean = True)
             If m_Page IsNot Nothing Then
                 FormClose()
             End If

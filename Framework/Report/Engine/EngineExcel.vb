@@ -21,7 +21,7 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
         ''' <summary>
         ''' ブックを開く（初回は新しいブックを作り、以降は同じブックに書く）
         ''' </summary>
-        Public Overrides Sub FormOpen(ByVal formName As String, ByVal newPage As Boolean)
+        Public Overrides Sub FormOpen(ByVal formName As String, Optional ByVal newPage As Boolean = True)
             MyBase.FormOpen(formName, newPage)
             If m_XlsCreator Is Nothing Then
                 m_XlsCreator = New ExcelCreator.XlsCreator()
@@ -47,6 +47,34 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
             End If
         End Sub
 
+        ''' <summary>右寄せ</summary>
+        Public ReadOnly Property PosHorzRight As ExcelCreator.xlPosHorz
+            Get
+                Return ExcelCreator.xlPosHorz.Right
+            End Get
+        End Property
+
+        ''' <summary>左寄せ</summary>
+        Public ReadOnly Property PosHorzLeft As ExcelCreator.xlPosHorz
+            Get
+                Return ExcelCreator.xlPosHorz.Left
+            End Get
+        End Property
+
+        ''' <summary>中央揃え</summary>
+        Public ReadOnly Property PosHorzCenter As ExcelCreator.xlPosHorz
+            Get
+                Return ExcelCreator.xlPosHorz.Center
+            End Get
+        End Property
+
+        ''' <summary>均等割付</summary>
+        Public ReadOnly Property PosHorzJustified As ExcelCreator.xlPosHorz
+            Get
+                Return ExcelCreator.xlPosHorz.Justify
+            End Get
+        End Property
+
         ''' <summary>セル（範囲）</summary>
         Public Function Cell(ByVal address As String) As ExcelCreator.XlsCell
             Return m_XlsCreator.Cell(address)
@@ -55,7 +83,7 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
         ''' <summary>
         ''' 範囲に罫線を引く（このブックの書き出しは罫線を持たないので、範囲の確認のみ）
         ''' </summary>
-        Public Sub LineSetting(ByVal address As String, ByVal position As FwkConst.LinePosition, ByVal style As FwkConst.xlLineStyle, ByVal color As Integer)
+        Public Sub LineSetting(ByVal address As String, ByVal position As Integer, ByVal style As Integer, ByVal color As Integer)
             m_XlsCreator.Cell(address)
         End Sub
 
@@ -70,6 +98,21 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
         ''' <summary>範囲の文字色（Excelの色番号、このブックの書き出しは文字色を持たない）</summary>
         Public Sub ForeColorSetting(ByVal address As String, ByVal exColor As Integer)
             m_XlsCreator.Cell(address)
+        End Sub
+
+        ''' <summary>列を削除する（0始まりの列番号から count 列）</summary>
+        Public Sub ColumnDelete(ByVal column As Integer, ByVal count As Integer)
+            m_XlsCreator.ColumnDelete(column, count)
+        End Sub
+
+        ''' <summary>セルの配置（0始まりの行・列）</summary>
+        Public Sub CellVAlign(ByVal row As Integer, ByVal column As Integer, ByVal align As VAlign)
+            Dim attr As ExcelCreator.XlsAttr = m_XlsCreator.Pos(column, row).Attr
+            Select Case align
+                Case VAlign.Top_Left
+                    attr.PosVert = ExcelCreator.xlPosVert.Top
+                    attr.PosHorz = ExcelCreator.xlPosHorz.Left
+            End Select
         End Sub
 
         ''' <summary>印刷時刻と著作権表示をヘッダに書く</summary>
@@ -108,5 +151,11 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
         End Function
 
     End Class
+
+    ''' <summary>セルの配置</summary>
+    Public Enum VAlign
+        ''' <summary>上・左寄せ</summary>
+        Top_Left = 0
+    End Enum
 
 End Namespace

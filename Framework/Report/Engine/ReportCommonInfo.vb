@@ -12,6 +12,14 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
         Pdf = 2
         ''' <summary>Excel</summary>
         ExcelF = 3
+        ''' <summary>専用用紙（青色申告決算書の様式）</summary>
+        Ao = 4
+        ''' <summary>ブラウザ表示</summary>
+        Browser = 5
+        ''' <summary>専用用紙の様式とPDFの両方</summary>
+        FormAnd2Pdf = 6
+        ''' <summary>財務帳票</summary>
+        Zai = 7
     End Enum
 
     ''' <summary>

@@ -35,7 +35,7 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
                         Dim rpt As AREditBase = DirectCast(If(copy = 1, edit, CreateEdit(info.ClassName)), AREditBase)
                         rpt.UserContext = info.UserContext
                         rpt.OutputInfo = info
-                        rpt.Run(False)
+                        rpt.RunReport()
                         document.Pages.AddRange(rpt.Document.Pages)
                     Else
                         Dim editor As EditBase = DirectCast(edit, EditBase)

@@ -310,6 +310,16 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Me.Value = value
         End Sub
 
+        ''' <summary>フォーカスがないときに表示される文字(書式つき、未入力は空)</summary>
+        <Browsable(False)>
+        Public ReadOnly Property DisplayText As String
+            Get
+                If Not m_Value.HasValue Then Return String.Empty
+                If DisplayFormat Is Nothing Then Return m_Value.Value.ToString()
+                Return DisplayFormat.FormatValue(Me.Value)
+            End Get
+        End Property
+
         <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
         Public Shadows Property DBValue As Object
             Get
@@ -592,7 +602,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         End Function
 
         ''' <summary>値(または文字)が一致する項目の添字(startIndex の次から、見つからなければ -1)</summary>
-        Public Overloads Function FindObject(ByVal obj As Object, ByVal startIndex As Integer, ByVal findTarget As TargetMember) As Integer
+        Public Overloads Function FindObject(ByVal obj As Object, Optional ByVal startIndex As Integer = -1, Optional ByVal findTarget As TargetMember = TargetMember.Value) As Integer
             Return FindIndex(If(obj Is Nothing, "", obj.ToString()), startIndex, findTarget, True)
         End Function
 

@@ -418,8 +418,29 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             End Set
         End Property
 
-        ''' <summary>取消ボタンを使うか(この画面は取消ボタンを持たないため設定値として保持します)</summary>
+        Private ReadOnly btnCancel As New Button()
+        Private m_UseCancel As Boolean
+
+        ''' <summary>取消ボタンが押されたとき</summary>
+        Public Event Cancel()
+
+        ''' <summary>取消ボタンを使うか</summary>
         Public Property UseCancel As Boolean
+            Get
+                Return m_UseCancel
+            End Get
+            Set(value As Boolean)
+                If value AndAlso Not Me.Controls.Contains(btnCancel) Then
+                    btnCancel.Text = "キャンセル"
+                    btnCancel.SetBounds(268, 98, 80, 24)
+                    Me.ClientSize = New Size(360, 134)
+                    AddHandler btnCancel.Click, Sub(s, e) RaiseEvent Cancel()
+                    Me.Controls.Add(btnCancel)
+                End If
+                m_UseCancel = value
+                btnCancel.Visible = value
+            End Set
+        End Property
 
         Public Property Value As Integer
             Get
@@ -464,6 +485,83 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Public Shadows Sub Show()
             MyBase.Show()
             Me.Refresh()
+        End Sub
+
+    End Class
+
+    ''' <summary>
+    ''' 保存先ファイルを選ぶダイアログ(リモート接続時に使う画面)
+    ''' </summary>
+    Public Class JalnorexSaveFileDialog
+        Implements IDisposable
+
+        Private ReadOnly m_Dialog As New SaveFileDialog()
+
+        Public Property DefaultExt As String
+            Get
+                Return m_Dialog.DefaultExt
+            End Get
+            Set(value As String)
+                m_Dialog.DefaultExt = value
+            End Set
+        End Property
+
+        Public Property FileName As String
+            Get
+                Return m_Dialog.FileName
+            End Get
+            Set(value As String)
+                m_Dialog.FileName = value
+            End Set
+        End Property
+
+        Public Property Filter As String
+            Get
+                Return m_Dialog.Filter
+            End Get
+            Set(value As String)
+                m_Dialog.Filter = value
+            End Set
+        End Property
+
+        Public Property FilterIndex As Integer
+            Get
+                Return m_Dialog.FilterIndex
+            End Get
+            Set(value As Integer)
+                m_Dialog.FilterIndex = value
+            End Set
+        End Property
+
+        Public Property InitialDirectory As String
+            Get
+                Return m_Dialog.InitialDirectory
+            End Get
+            Set(value As String)
+                m_Dialog.InitialDirectory = value
+            End Set
+        End Property
+
+        Public Property Title As String
+            Get
+                Return m_Dialog.Title
+            End Get
+            Set(value As String)
+                m_Dialog.Title = value
+            End Set
+        End Property
+
+        Public Function ShowDialog() As DialogResult
+            Return m_Dialog.ShowDialog()
+        End Function
+
+        ''' <summary>ダイアログの資源を解放します</summary>
+        Public Sub Close()
+            m_Dialog.Dispose()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            m_Dialog.Dispose()
         End Sub
 
     End Class

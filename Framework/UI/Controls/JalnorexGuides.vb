@@ -33,13 +33,13 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         End Enum
 
         ''' <summary>ガイドの列の表示設定</summary>
-        Public Class GuideColumnFormat
-            Public Property Name As String = ""
-            Public Property ColumnWidth As Integer = 80
-            Public Property Visible As Boolean = True
-            Public Property Format As String = ""
+        Public Structure GuideColumnFormat
+            Public Property Name As String
+            Public Property ColumnWidth As Integer
+            Public Property Visible As Boolean
+            Public Property Format As String
             Public Property Alignment As HorizontalAlignment
-        End Class
+        End Structure
 
         Public Event GuideClose(ByVal selectData As DataSet, ByVal isOKClose As Boolean)
 
@@ -138,7 +138,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             sheet.MaxColumns = cols
             sheet.MaxRows = view.Count
             For c As Integer = 0 To cols - 1
-                If ColumnFormats IsNot Nothing AndAlso ColumnFormats(c) IsNot Nothing Then
+                If ColumnFormats IsNot Nothing Then
                     sheet.Columns(c).Caption = ColumnFormats(c).Name
                     sheet.Columns(c).Width = ColumnFormats(c).ColumnWidth
                     sheet.Columns(c).Hidden = Not ColumnFormats(c).Visible

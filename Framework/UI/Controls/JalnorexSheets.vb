@@ -179,6 +179,10 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Return m_WriteOnlyCells.Contains(KeyOf(PositionOf(mRow, key)))
         End Function
 
+        Public Function IsCellWriteOnly(ByVal position As MPosition) As Boolean
+            Return m_WriteOnlyCells.Contains(KeyOf(position))
+        End Function
+
         Public Sub SetCellWriteOnly(ByVal mRow As Integer, ByVal key As String, ByVal value As Boolean)
             Dim k As String = KeyOf(PositionOf(mRow, key))
             If value Then m_WriteOnlyCells.Add(k) Else m_WriteOnlyCells.Remove(k)
@@ -329,6 +333,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             NextControl
             Right
             RIGHTMOST
+            RIGHTMOST_COLUMN = RIGHTMOST
         End Enum
 
         Public Sub New()
@@ -357,6 +362,97 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Public Sub SetDBValue(ByVal position As Position, ByVal value As Object)
             Controller.SetDBValue(position, value)
         End Sub
+
+        ''' <summary>
+        ''' セルにデータベースの値を設定します。数値セルの範囲を超える値は設定せず、overflowMessage を表示します。
+        ''' (呼び出し元はどれも二つの Boolean に False を渡しており、ここではそれ以上の意味を持たせていません)
+        ''' </summary>
+        Public Sub SetDBValue(ByVal position As Position, ByVal value As Object, ByVal flag1 As Boolean, ByVal flag2 As Boolean, ByVal overflowMessage As String)
+            Dim ne As Editors.NumberEditor = TryCast(Me(position).Editor, Editors.NumberEditor)
+            Dim d As Decimal
+            If ne IsNot Nothing AndAlso value IsNot Nothing AndAlso Not IsDBNull(value) _
+                AndAlso Decimal.TryParse(value.ToString(), d) AndAlso (d > ne.MaxValue OrElse d < ne.MinValue) Then
+                MessageBox.Show(overflowMessage, Me.FindForm()?.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Return
+            End If
+            Controller.SetDBValue(position, value)
+        End Sub
+
+        ''' <summary>セルの値をデータベースの値として返します(空は DBNull)</summary>
+        Public Function GetDBValue(ByVal position As Position) As Object
+            Return Controller.GetDBValue(position)
+        End Function
+
+        ''' <summary>セルの属性を一つ設定します</summary>
+        Public Sub SetCellInfo(ByVal column As Integer, ByVal row As Integer, ByVal info As CellInfo, ByVal value As Object)
+            Dim c As Cell = Me(column, row)
+            Select Case info
+                Case CellInfo.BackColor : c.BackColor = CType(value, Color)
+                Case CellInfo.ForeColor : c.ForeColor = CType(value, Color)
+                Case CellInfo.Disable : c.Enabled = Not CBool(value)
+                Case CellInfo.Editor : c.Editor = value
+                Case CellInfo.HorizontalAlignment : c.AlignHorizontal = CType(value, AlignHorizontal)
+                Case CellInfo.VerticalAlignment : c.AlignVertical = CType(value, AlignVertical)
+                Case CellInfo.Lock : c.Lock = CBool(value)
+            End Select
+        End Sub
+
+        ''' <summary>範囲の全セルに属性を一つ設定します</summary>
+        Public Sub SetCellInfo(ByVal range As Range, ByVal info As CellInfo, ByVal value As Object)
+            For r As Integer = range.TopRow To Math.Min(range.BottomRow, MaxRows - 1)
+                For c As Integer = range.LeftColumn To Math.Min(range.RightColumn, MaxColumns - 1)
+                    SetCellInfo(c, r, info, value)
+                Next
+            Next
+        End Sub
+
+        ''' <summary>マウスがセル上にあるときのカーソル(Nothing で既定)</summary>
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public Property CrossCursor As Cursor
+            Get
+                Return If(Me.Cursor Is Cursors.Default, Nothing, Me.Cursor)
+            End Get
+            Set(value As Cursor)
+                Me.Cursor = If(value, Cursors.Default)
+            End Set
+        End Property
+
+        ''' <summary>アクティブセルの位置</summary>
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public Property CellPosition As Position
+            Get
+                Return ActivePosition
+            End Get
+            Set(value As Position)
+                ActivePosition = value
+            End Set
+        End Property
+
+        ''' <summary>アクティブセルのエディタ</summary>
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public Property CellEditor As Object
+            Get
+                Return ActiveCell.Editor
+            End Get
+            Set(value As Object)
+                ActiveCell.Editor = value
+            End Set
+        End Property
+
+        Private m_CellRange As Range
+
+        ''' <summary>選択範囲(設定するとその左上のセルがアクティブになります)</summary>
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public Property CellRange As Range
+            Get
+                If m_CellRange Is Nothing Then Return New Range(ActivePosition.Column, ActivePosition.Row, ActivePosition.Column, ActivePosition.Row)
+                Return m_CellRange
+            End Get
+            Set(value As Range)
+                m_CellRange = value
+                If value IsNot Nothing Then ActivePosition = value.Position
+            End Set
+        End Property
 
         Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
             If SheetKeys.Process(Me, keyData, Controller, EnterMoveDirection = Direction.Down) Then Return True
@@ -434,6 +530,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Horizontal = Right
             TopDown = Down
             BottomUp = 2
+            Row = Right
+            Column = Down
         End Enum
 
         Public Enum LastCellEnter
@@ -468,6 +566,27 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Public Sub SetDBValue(ByVal position As MPosition, ByVal value As Object)
             Controller.SetDBValue(position, value)
         End Sub
+
+        ''' <summary>セルの値をデータベースの値として返します(空は DBNull)</summary>
+        Public Function GetDBValue(ByVal position As MPosition) As Object
+            Return Controller.GetDBValue(position)
+        End Function
+
+        ''' <summary>全セルの値と書式を消します</summary>
+        Public Sub Clear()
+            ClearCells()
+        End Sub
+
+        ''' <summary>マウスがセル上にあるときのカーソル(Nothing で既定)</summary>
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public Property CrossCursor As Cursor
+            Get
+                Return If(Me.Cursor Is Cursors.Default, Nothing, Me.Cursor)
+            End Get
+            Set(value As Cursor)
+                Me.Cursor = If(value, Cursors.Default)
+            End Set
+        End Property
 
         Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
             If SheetKeys.Process(Me, keyData, Controller, EnterMoveDirection = Direction.Down) Then Return True

@@ -8,6 +8,14 @@ Namespace Jalnorex.Ixvorio.Framework.UI
     ''' </summary>
     Public Class JalnorexTree
         Inherits Infragistics.Win.UltraWinTree.UltraTree
+
+        ''' <summary>False: typed characters do not jump to a node</summary>
+        Public Property AllowKeyboardSearch As Boolean = True
+
+        Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
+            If Not AllowKeyboardSearch AndAlso Not Char.IsControl(e.KeyChar) Then e.Handled = True
+            MyBase.OnKeyPress(e)
+        End Sub
     End Class
 
     ''' <summary>
@@ -217,9 +225,10 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             If m_CurrentPage IsNot Nothing AndAlso Not m_CurrentPage.DoBeforeSelect() Then e.Cancel = True
         End Sub
 
-        Private Sub treBase_AfterSelect(sender As Object, e As TreeViewEventArgs) Handles treBase.AfterSelect
+        Private Sub treBase_AfterSelect(sender As Object, e As Infragistics.Win.UltraWinTree.SelectEventArgs) Handles treBase.AfterSelect
             Dim page As TreePageBase2 = Nothing
-            If e.Node Is Nothing OrElse Not m_Pages.TryGetValue(e.Node.Name, page) Then Return
+            Dim node As TreeNode = treBase.SelectedNode
+            If node Is Nothing OrElse Not m_Pages.TryGetValue(node.Name, page) Then Return
             If m_CurrentPage IsNot Nothing AndAlso m_CurrentPage IsNot page Then m_CurrentPage.Visible = False
             m_CurrentPage = page
             page.Visible = True

@@ -162,6 +162,11 @@ Namespace GrapeCity.Win.ElTabelle
             Return c
         End Function
 
+        ''' <summary>Removes one cell (value and style)</summary>
+        Protected Sub RemoveCell(ByVal row As Integer, ByVal column As Integer)
+            m_Cells.Remove(Key(row, column))
+        End Sub
+
         ''' <summary>Removes every cell (values and styles)</summary>
         Protected Sub ClearCells()
             m_Cells.Clear()
@@ -213,6 +218,7 @@ Namespace GrapeCity.Win.ElTabelle
             Next
             For i As Integer = 0 To rws - 1
                 Dim r As Row = Rows.Find(i)
+                If r IsNot Nothing AndAlso View.Rows(i).Height <> Math.Max(2, r.Height) Then View.Rows(i).Height = Math.Max(2, r.Height)
                 If r IsNot Nothing AndAlso View.Rows(i).Visible = r.Hidden Then
                     If View.CurrentCell IsNot Nothing AndAlso View.CurrentCell.RowIndex = i Then View.CurrentCell = Nothing
                     View.Rows(i).Visible = Not r.Hidden
@@ -286,6 +292,7 @@ Namespace GrapeCity.Win.ElTabelle
 
         Private Sub View_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs) Handles View.CellBeginEdit
             If Not IsEditable(e.RowIndex, e.ColumnIndex) Then e.Cancel = True
+            If Not e.Cancel AndAlso Not OnEditBeginning(e.RowIndex, e.ColumnIndex) Then e.Cancel = True
         End Sub
 
         Private Sub View_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles View.CellEndEdit
@@ -379,6 +386,10 @@ Namespace GrapeCity.Win.ElTabelle
         End Sub
         Protected Overridable Sub OnEditEnded(ByVal row As Integer, ByVal column As Integer)
         End Sub
+        ''' <summary>An edit is about to start; False cancels it</summary>
+        Protected Overridable Function OnEditBeginning(ByVal row As Integer, ByVal column As Integer) As Boolean
+            Return True
+        End Function
 
 #End Region
 
@@ -508,6 +519,7 @@ Namespace GrapeCity.Win.ElTabelle
         Public Event CellNotify(ByVal sender As Object, ByVal e As CellNotifyEventArgs)
         Public Event LeaveEdit(ByVal sender As Object, ByVal e As LeaveEditEventArgs)
         Public Event ValueChanged(ByVal sender As Object, ByVal e As ValueChangedEventArgs)
+        Public Event EnterEdit(ByVal sender As Object, ByVal e As EnterEditEventArgs)
 
         Private m_MaxRows As Integer = 1
         Private m_MaxColumns As Integer = 1
@@ -516,6 +528,8 @@ Namespace GrapeCity.Win.ElTabelle
             MyBase.New()
             ColumnHeaders = New HeaderArea() With {.Owner = Me}
             RowHeaders = New HeaderArea() With {.Owner = Me}
+            AddHandler View.RowHeaderMouseClick, Sub(s, e) RowHeaders.OnHeaderClick(New ClickEventArgs(New Position(-1, e.RowIndex)))
+            AddHandler View.ColumnHeaderMouseClick, Sub(s, e) ColumnHeaders.OnHeaderClick(New ClickEventArgs(New Position(e.ColumnIndex, -1)))
         End Sub
 
         Public ReadOnly Property ColumnHeaders As HeaderArea
@@ -570,6 +584,17 @@ Namespace GrapeCity.Win.ElTabelle
 
         ''' <summary>Whether locked cells are protected from editing</summary>
         Public Property Protect As Boolean
+
+        Private m_Ime As ImeHandler
+
+        ''' <summary>The IME reading handler of this grid</summary>
+        <Browsable(False)>
+        Public ReadOnly Property Ime As ImeHandler
+            Get
+                If m_Ime Is Nothing Then m_Ime = New ImeHandler() With {.Target = Me}
+                Return m_Ime
+            End Get
+        End Property
 
         ''' <summary>Row coloring mode</summary>
         Public Property ViewMode As ViewMode
@@ -655,6 +680,65 @@ Namespace GrapeCity.Win.ElTabelle
             ClearCells()
         End Sub
 
+        ''' <summary>Clears the values of the range's cells; with All also their attributes</summary>
+        Public Sub Clear(ByVal range As Range, ByVal mode As DataTransferMode)
+            For r As Integer = range.TopRow To Math.Min(range.BottomRow, m_MaxRows - 1)
+                For c As Integer = range.LeftColumn To Math.Min(range.RightColumn, m_MaxColumns - 1)
+                    If mode = DataTransferMode.All Then
+                        RemoveCell(r, c)
+                    Else
+                        Dim cell As Cell = FindCell(r, c)
+                        If cell IsNot Nothing Then cell.Value = Nothing
+                    End If
+                Next
+            Next
+            RefreshView()
+        End Sub
+
+        ''' <summary>Copies the range's cells to the block starting at the destination: values, and with
+        ''' All / ValueAttributesAndLayout also editor, colours, lock and alignment</summary>
+        Public Sub Copy(ByVal source As Range, ByVal destination As Position, ByVal mode As DataTransferMode)
+            Dim withStyle As Boolean = (mode = DataTransferMode.All OrElse mode = DataTransferMode.ValueAttributesAndLayout)
+            Dim values As New List(Of Tuple(Of Integer, Integer, Cell))()
+            For r As Integer = source.TopRow To Math.Min(source.BottomRow, m_MaxRows - 1)
+                For c As Integer = source.LeftColumn To Math.Min(source.RightColumn, m_MaxColumns - 1)
+                    values.Add(Tuple.Create(r - source.TopRow, c - source.LeftColumn, FindCell(r, c)))
+                Next
+            Next
+            For Each v As Tuple(Of Integer, Integer, Cell) In values
+                Dim r As Integer = destination.Row + v.Item1, c As Integer = destination.Column + v.Item2
+                If r >= m_MaxRows OrElse c >= m_MaxColumns Then Continue For
+                Dim src As Cell = v.Item3
+                Dim dst As Cell = GetCell(r, c)
+                dst.Value = If(src Is Nothing, Nothing, src.Value)
+                If withStyle AndAlso src IsNot Nothing Then
+                    dst.Editor = src.Editor : dst.BackColor = src.BackColor : dst.ForeColor = src.ForeColor
+                    dst.Lock = src.Lock : dst.Enabled = src.Enabled : dst.CanActivate = src.CanActivate
+                    dst.AlignHorizontal = src.AlignHorizontal : dst.AlignVertical = src.AlignVertical
+                    dst.Font = src.Font : dst.ImeMode = src.ImeMode : dst.Border = src.Border
+                End If
+            Next
+            RefreshView()
+        End Sub
+
+        ''' <summary>Removes a row: the rows below move up and MaxRows drops by one.
+        ''' (Every caller passes False for the second argument; the stand-in reads nothing from it.)</summary>
+        Public Sub RemoveRow(ByVal row As Integer, ByVal flag As Boolean)
+            If row < 0 OrElse row >= m_MaxRows Then Return
+            ShiftRows(row, 1)
+            MaxRows = m_MaxRows - 1
+        End Sub
+
+        ''' <summary>The selected blocks (each selected cell as a block; the active cell if none)</summary>
+        Public Function GetBlocks(ByVal type As BlocksType) As Range()
+            Dim blocks As Range() = GetSelectionRanges()
+            If blocks.Length = 0 AndAlso m_MaxRows > 0 AndAlso m_MaxColumns > 0 Then
+                Dim p As Position = ActivePosition
+                blocks = New Range() {New Range(p.Column, p.Row, p.Column, p.Row)}
+            End If
+            Return blocks
+        End Function
+
         Protected Overrides Sub OnGridCellClick(row As Integer, column As Integer, doubleClick As Boolean)
             Dim e As New ClickEventArgs(New Position(column, row))
             If doubleClick Then RaiseEvent CellDoubleClick(Me, e) Else RaiseEvent CellClick(Me, e)
@@ -678,6 +762,12 @@ Namespace GrapeCity.Win.ElTabelle
         Protected Overrides Sub OnEditEnded(row As Integer, column As Integer)
             RaiseEvent LeaveEdit(Me, New LeaveEditEventArgs() With {.Position = New Position(column, row)})
         End Sub
+
+        Protected Overrides Function OnEditBeginning(row As Integer, column As Integer) As Boolean
+            Dim e As New EnterEditEventArgs() With {.Position = New Position(column, row)}
+            RaiseEvent EnterEdit(Me, e)
+            Return Not e.Cancel
+        End Function
 
     End Class
 
@@ -789,6 +879,7 @@ Namespace GrapeCity.Win.ElTabelle
                     If column >= m_MaxColumns Then m_MaxColumns = column + 1
                     If row >= MaxRows Then MaxRows = row + 1
                 End If
+                c.Key = GetKey(column, row)
                 Return c
             End Get
         End Property
@@ -890,6 +981,16 @@ Namespace GrapeCity.Win.ElTabelle
                 Return m_Index
             End Get
         End Property
+        ''' <summary>Number of rows of one record</summary>
+        Public ReadOnly Property MaxRows As Integer
+            Get
+                Return m_Sheet.RowsPerMRowCount
+            End Get
+        End Property
+        ''' <summary>Height of one of the record's rows</summary>
+        Public Function GetRowHeight(ByVal row As Integer) As Integer
+            Return m_Sheet.Rows(m_Index * m_Sheet.RowsPerMRowCount + row).Height
+        End Function
     End Class
 
     Public Class MRowCollection
@@ -954,6 +1055,17 @@ Namespace GrapeCity.Win.ElTabelle
         Public Property MRowColorPattern As Color()
         Public Property DataBindingMode As DataBindingMode
         Public Property ShowResizeTip As DirectionMode
+
+        Friend ReadOnly Property RowsPerMRowCount As Integer
+            Get
+                Return RowsPerMRow
+            End Get
+        End Property
+
+        ''' <summary>One record of the grid</summary>
+        Public Function GetMRow(ByVal mRow As Integer) As MRow
+            Return New MRow(Me, mRow)
+        End Function
 
         Private ReadOnly Property RowsPerMRow As Integer
             Get
@@ -1070,11 +1182,17 @@ Namespace GrapeCity.Win.ElTabelle
 
         ''' <summary>Name of the current cell</summary>
         <Browsable(False)>
-        Public ReadOnly Property ActiveCellKey As String
+        Public Property ActiveCellKey As String
             Get
                 Dim p As MPosition = ActivePosition
                 Return If(m_Template.Cells.GetKey(p.Column, p.Row), "")
             End Get
+            Set(value As String)
+                ' moves to the named cell of the current record
+                If value Is Nothing OrElse Not m_Template.Cells.HasKey(value) Then Return
+                Dim p As Point = m_Template.Cells.GetIndex(value)
+                ActivePosition = New MPosition(ActiveMRowIndex, p.X, p.Y)
+            End Set
         End Property
 
         <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
@@ -1129,7 +1247,9 @@ Namespace GrapeCity.Win.ElTabelle
                 Case MKeyAction.Down : MoveBy(1, 0, False)
                 Case MKeyAction.Left : MoveBy(0, -1, False)
                 Case MKeyAction.Right : MoveBy(0, 1, False)
-                Case MKeyAction.NextCell, MKeyAction.MTabNext : MoveBy(0, 1, True)
+                Case MKeyAction.NextCell, MKeyAction.MTabNext, MKeyAction.Tab : MoveBy(0, 1, True)
+                Case MKeyAction.NextColumn : MoveBy(0, 1, False)
+                Case MKeyAction.RightMargin : MoveBy(0, GridColumnCount(), False)
                 Case MKeyAction.PreviousCell, MKeyAction.MTabPrevious : MoveBy(0, -1, True)
                 Case MKeyAction.EndKey : MoveBy(0, GridColumnCount(), False)
                 Case MKeyAction.HomeKey : MoveBy(0, -GridColumnCount(), False)
@@ -1194,9 +1314,17 @@ Namespace GrapeCity.Win.ElTabelle
             Dim e As New MLeaveCellEventArgs(ToMPosition(row, column), ToMPosition(newRow, newColumn), MoveStatus.OnChanged)
             RaiseEvent LeaveCell(Me, e)
             If e.Cancel Then Return False
-            Dim en As New MEnteringCellEventArgs(ToMPosition(newRow, newColumn))
+            Dim target As MPosition = ToMPosition(newRow, newColumn)
+            Dim en As New MEnteringCellEventArgs(target)
             RaiseEvent EnteringCell(Me, en)
-            Return Not en.Cancel
+            If en.Cancel Then Return False
+            If en.NewPosition <> target Then
+                ' a handler chose another cell: go there once this move has been refused
+                Dim redirect As MPosition = en.NewPosition
+                If Me.IsHandleCreated Then Me.BeginInvoke(New Action(Sub() ActivePosition = redirect)) Else ActivePosition = redirect
+                Return False
+            End If
+            Return True
         End Function
 
         Protected Overrides Sub OnGridEnteredCell(row As Integer, column As Integer)
@@ -1211,11 +1339,46 @@ Namespace GrapeCity.Win.ElTabelle
             RaiseEvent LeaveEdit(Me, New MLeaveEditEventArgs(ToMPosition(row, column)))
         End Sub
 
-        ''' <summary>Passes the IME reading of typed text to ResultString handlers</summary>
+        ''' <summary>Passes the IME reading of typed text to ResultString handlers (and to the Ime handler)</summary>
         Public Sub OnResultString(ByVal readString As String)
             RaiseEvent ResultString(Me, New ResultStringEventArgs(readString))
+            If m_Ime IsNot Nothing Then m_Ime.OnResultString(readString)
         End Sub
 
+        Private m_Ime As ImeHandler
+        Private ReadOnly m_Shortcuts As New ShortcutKeys()
+
+        ''' <summary>The IME reading handler of this grid</summary>
+        <Browsable(False)>
+        Public ReadOnly Property Ime As ImeHandler
+            Get
+                If m_Ime Is Nothing Then m_Ime = New ImeHandler() With {.Target = Me}
+                Return m_Ime
+            End Get
+        End Property
+
+        ''' <summary>Keys registered as shortcuts of the grid, with the columns they apply to (-1: all)</summary>
+        <Browsable(False)>
+        Public ReadOnly Property Shortcuts As ShortcutKeys
+            Get
+                Return m_Shortcuts
+            End Get
+        End Property
+
+    End Class
+
+    ''' <summary>Keys registered on a grid, each with the columns it applies to.</summary>
+    Public Class ShortcutKeys
+        Private ReadOnly m_Keys As New Dictionary(Of Keys, Integer())()
+        Public Sub Add(ByVal key As Keys, ByVal columns As Integer())
+            m_Keys(key) = columns
+        End Sub
+        Public Sub Remove(ByVal key As Keys)
+            m_Keys.Remove(key)
+        End Sub
+        Public Function Contains(ByVal key As Keys) As Boolean
+            Return m_Keys.ContainsKey(key)
+        End Function
     End Class
 
     ''' <summary>Book of sheets: a panel holding the sheet controls placed on it.</summary>
@@ -1232,6 +1395,21 @@ Namespace GrapeCity.Win.ElTabelle
         Public Property AllowIteration As Boolean
         Public Property ScrollBars As ScrollBars
         Public Property ScrollBarStyle As ScrollBarStyle
+        Public Property TabStyle As TabStyle
+        Private m_Redraw As Boolean = True
+        ''' <summary>Whether the book's sheets paint changes at once</summary>
+        Public Property Redraw As Boolean
+            Get
+                Return m_Redraw
+            End Get
+            Set(value As Boolean)
+                m_Redraw = value
+                For Each c As Control In Me.Controls
+                    Dim g As GridBase = TryCast(c, GridBase)
+                    If g IsNot Nothing Then g.Redraw = value
+                Next
+            End Set
+        End Property
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit

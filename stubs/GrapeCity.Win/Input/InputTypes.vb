@@ -18,6 +18,7 @@ Namespace GrapeCity.Win.Input
         NextControl
         PreviousControl
         CharInput
+        CommitExit
     End Enum
 
     Public Enum KeyActions
@@ -48,6 +49,15 @@ Namespace GrapeCity.Win.Input
         Previous
         KeyDown
         KeyUp
+        Calculate
+        EditExit
+        EditPreviousCell
+        NextCell
+        PreviousCell
+        Forward
+        Backward
+        GoNextControl
+        GoPreviousControl
     End Enum
 
     Public Enum TargetMember
@@ -81,6 +91,8 @@ Namespace GrapeCity.Win.Input
         Invisible
         Never
         [On]
+        Hide
+        Focused
     End Enum
 
     Public Enum AlignHorizontal
@@ -119,6 +131,8 @@ Namespace GrapeCity.Win.Input
         HighEmphasis
         RaisedFlat
         Red
+        Blue
+        ThreeDimensions
     End Enum
 
     Public Enum ClearAction

@@ -24,6 +24,38 @@ Namespace Infragistics.Win.UltraWinTree
         Public Property NodeAppearance As Infragistics.Win.Appearance
         Public Property ActiveNodeAppearance As Infragistics.Win.Appearance
         Public Property SelectedNodeAppearance As Infragistics.Win.Appearance
+        Private m_NodeAppearance As Infragistics.Win.Appearance
+        Private m_ExpandedNodeAppearance As Infragistics.Win.Appearance
+        ''' <summary>Look of an expanded node (its Image is shown while the node is expanded)</summary>
+        Public Property ExpandedNodeAppearance As Infragistics.Win.Appearance
+            Get
+                If m_ExpandedNodeAppearance Is Nothing Then m_ExpandedNodeAppearance = New Infragistics.Win.Appearance()
+                Return m_ExpandedNodeAppearance
+            End Get
+            Set(value As Infragistics.Win.Appearance)
+                m_ExpandedNodeAppearance = value
+            End Set
+        End Property
+    End Class
+
+    ''' <summary>Overrides per node level (0 = root nodes), created as they are asked for</summary>
+    Public Class NodeLevelOverrideCollection
+        Private ReadOnly m_Items As New Dictionary(Of Integer, Override)()
+        Default Public ReadOnly Property Item(ByVal level As Integer) As Override
+            Get
+                Dim o As Override = Nothing
+                If Not m_Items.TryGetValue(level, o) Then
+                    o = New Override() With {.NodeAppearance = New Infragistics.Win.Appearance()}
+                    m_Items(level) = o
+                End If
+                Return o
+            End Get
+        End Property
+        Friend Function Find(ByVal level As Integer) As Override
+            Dim o As Override = Nothing
+            m_Items.TryGetValue(level, o)
+            Return o
+        End Function
     End Class
 
     Public Class UltraTreeOverride
@@ -64,6 +96,13 @@ Namespace Infragistics.Win.UltraWinTree
         Public Function Add(ByVal key As String, ByVal text As String) As UltraTreeNode
             Dim node As New UltraTreeNode(key, text)
             m_Nodes.Add(node)
+            Return node
+        End Function
+
+        ''' <summary>Inserts a new node with a key at the index</summary>
+        Public Function Insert(ByVal index As Integer, ByVal key As String, ByVal text As String) As UltraTreeNode
+            Dim node As New UltraTreeNode(key, text)
+            m_Nodes.Insert(index, node)
             Return node
         End Function
 
@@ -123,6 +162,44 @@ Namespace Infragistics.Win.UltraWinTree
             End Set
         End Property
         Public Property Override As New Override()
+        Private m_LeftImages As NodeImages
+        ''' <summary>Images shown left of the node's text (the last one added is shown)</summary>
+        Public ReadOnly Property LeftImages As NodeImages
+            Get
+                If m_LeftImages Is Nothing Then m_LeftImages = New NodeImages(Me)
+                Return m_LeftImages
+            End Get
+        End Property
+        ''' <summary>Whether the node's children are shown</summary>
+        Public Property Expanded As Boolean
+            Get
+                Return Me.IsExpanded
+            End Get
+            Set(value As Boolean)
+                If value Then Me.Expand() Else Me.Collapse()
+            End Set
+        End Property
+        ''' <summary>Whether the node is in the visible part of the tree</summary>
+        Public ReadOnly Property IsInView As Boolean
+            Get
+                Return Me.IsVisible
+            End Get
+        End Property
+        Public Shadows ReadOnly Property Parent As UltraTreeNode
+            Get
+                Return TryCast(MyBase.Parent, UltraTreeNode)
+            End Get
+        End Property
+        Public Shadows ReadOnly Property PrevVisibleNode As UltraTreeNode
+            Get
+                Return TryCast(MyBase.PrevVisibleNode, UltraTreeNode)
+            End Get
+        End Property
+        Public Shadows ReadOnly Property NextVisibleNode As UltraTreeNode
+            Get
+                Return TryCast(MyBase.NextVisibleNode, UltraTreeNode)
+            End Get
+        End Property
         Public Property CheckedState As CheckState
             Get
                 Return If(Me.Checked, CheckState.Checked, CheckState.Unchecked)
@@ -134,6 +211,53 @@ Namespace Infragistics.Win.UltraWinTree
     End Class
 
     ''' <summary>Arguments of the event raised before a node is selected (Cancel keeps the old one).</summary>
+    ''' <summary>Images of a node, shown through the tree's ImageList</summary>
+    Public Class NodeImages
+        Private ReadOnly m_Node As System.Windows.Forms.TreeNode
+        Private ReadOnly m_Images As New List(Of Image)()
+        Friend Sub New(ByVal node As System.Windows.Forms.TreeNode)
+            m_Node = node
+        End Sub
+        Public ReadOnly Property Count As Integer
+            Get
+                Return m_Images.Count
+            End Get
+        End Property
+        Public Sub Add(ByVal image As Image)
+            m_Images.Add(image)
+            Dim tree As System.Windows.Forms.TreeView = m_Node.TreeView
+            If tree Is Nothing OrElse image Is Nothing Then Return
+            If tree.ImageList Is Nothing Then tree.ImageList = New ImageList()
+            Dim key As String = "img" & image.GetHashCode().ToString()
+            If Not tree.ImageList.Images.ContainsKey(key) Then tree.ImageList.Images.Add(key, image)
+            m_Node.ImageKey = key
+            m_Node.SelectedImageKey = key
+        End Sub
+        Public Sub Clear()
+            m_Images.Clear()
+            m_Node.ImageKey = Nothing
+            m_Node.SelectedImageKey = Nothing
+        End Sub
+    End Class
+
+    ''' <summary>Arguments of BeforeActivate: the node about to become active; Cancel keeps the old one</summary>
+    Public Class CancelableNodeEventArgs
+        Inherits System.ComponentModel.CancelEventArgs
+        Public Sub New(ByVal node As UltraTreeNode)
+            Me.TreeNode = node
+        End Sub
+        Public ReadOnly Property TreeNode As UltraTreeNode
+    End Class
+
+    ''' <summary>Arguments of AfterSelect: the nodes now selected</summary>
+    Public Class SelectEventArgs
+        Inherits EventArgs
+        Public Sub New(ByVal newSelections As List(Of UltraTreeNode))
+            Me.NewSelections = newSelections
+        End Sub
+        Public ReadOnly Property NewSelections As List(Of UltraTreeNode)
+    End Class
+
     Public Class BeforeSelectEventArgs
         Inherits System.ComponentModel.CancelEventArgs
         Public Sub New(ByVal newSelections As List(Of UltraTreeNode))
@@ -181,11 +305,52 @@ Namespace Infragistics.Win.UltraWinTree
             Return If(found.Length > 0, TryCast(found(0), UltraTreeNode), Nothing)
         End Function
 
+        ''' <summary>Overrides per node level: a level's NodeAppearance.Image / ExpandedNodeAppearance.Image
+        ''' are shown on its nodes that have no image of their own</summary>
+        Public ReadOnly Property NodeLevelOverrides As New NodeLevelOverrideCollection()
+
+        Private Sub ApplyLevelImage(ByVal node As System.Windows.Forms.TreeNode)
+            Dim un As UltraTreeNode = TryCast(node, UltraTreeNode)
+            If un Is Nothing OrElse un.LeftImages.Count > 0 Then Return
+            Dim o As Override = NodeLevelOverrides.Find(node.Level)
+            If o Is Nothing Then Return
+            Dim img As Image = TryCast(If(node.IsExpanded, o.ExpandedNodeAppearance.Image, If(o.NodeAppearance Is Nothing, Nothing, o.NodeAppearance.Image)), Image)
+            If img Is Nothing Then Return
+            If Me.ImageList Is Nothing Then Me.ImageList = New ImageList()
+            Dim key As String = "img" & img.GetHashCode().ToString()
+            If Not Me.ImageList.Images.ContainsKey(key) Then Me.ImageList.Images.Add(key, img)
+            node.ImageKey = key : node.SelectedImageKey = key
+        End Sub
+
+        Protected Overrides Sub OnAfterExpand(e As TreeViewEventArgs)
+            ApplyLevelImage(e.Node)
+            MyBase.OnAfterExpand(e)
+        End Sub
+
+        Protected Overrides Sub OnAfterCollapse(e As TreeViewEventArgs)
+            ApplyLevelImage(e.Node)
+            MyBase.OnAfterCollapse(e)
+        End Sub
+
+        Public Event BeforeActivate(ByVal sender As Object, ByVal e As CancelableNodeEventArgs)
+        Public Shadows Event AfterSelect(ByVal sender As Object, ByVal e As SelectEventArgs)
+
         Protected Overrides Sub OnBeforeSelect(e As TreeViewCancelEventArgs)
-            Dim args As New BeforeSelectEventArgs(New List(Of UltraTreeNode)({TryCast(e.Node, UltraTreeNode)}))
-            RaiseEvent BeforeSelect(Me, args)
-            e.Cancel = args.Cancel
+            Dim activate As New CancelableNodeEventArgs(TryCast(e.Node, UltraTreeNode))
+            RaiseEvent BeforeActivate(Me, activate)
+            If activate.Cancel Then
+                e.Cancel = True
+            Else
+                Dim args As New BeforeSelectEventArgs(New List(Of UltraTreeNode)({TryCast(e.Node, UltraTreeNode)}))
+                RaiseEvent BeforeSelect(Me, args)
+                e.Cancel = args.Cancel
+            End If
             MyBase.OnBeforeSelect(e)
+        End Sub
+
+        Protected Overrides Sub OnAfterSelect(e As TreeViewEventArgs)
+            MyBase.OnAfterSelect(e)
+            RaiseEvent AfterSelect(Me, New SelectEventArgs(Me.SelectedNodes))
         End Sub
 
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit

@@ -137,7 +137,7 @@ Namespace Zai.Fw.Report
         '''   GrapeCity.ActiveReports.SectionReport.ReportStart イベントをオーバーライドします。
         ''' </summary>
         ''' <remarks></remarks>
-        Private Sub ZaiFwAREditBase_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs)
+        Private Sub ZaiFwAREditBase_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
             If Me.ParentReport IsNot Nothing Then
                 ' A subreport reads the sign choice its parent stored in ParentIsDelta, so the
                 ' parent's ReportStart must have run first. The DirectCast throws if the parent is
@@ -288,7 +288,7 @@ Namespace Zai.Fw.Report
         '''  GrapeCity.ActiveReports.SectionReport.ReportEnd イベントをオーバーライドします。
         ''' </summary>
         ''' <remarks></remarks>
-        Private Sub ZaiFwAREditBase_ReportEnd(ByVal sender As Object, ByVal e As System.EventArgs)
+        Private Sub ZaiFwAREditBase_ReportEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportEnd
 
             If (Not Equals(Me.ParentReport, Nothing)) Then
                 Return

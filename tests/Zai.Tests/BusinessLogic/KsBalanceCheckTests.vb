@@ -1,0 +1,78 @@
+Imports Jalnorex.Ixvorio.Framework.Data
+Imports Jalnorex.Ixvorio.Zai.Ks.BusinessLogic
+Imports Jalnorex.Ixvorio.Zai.Ks.Data
+
+Namespace BusinessLogic
+
+    ''' <summary>
+    ''' The balance check of the closing statements (ZaiKsYosoShikibetsuBusinessLogic.CheckBalanceError, 032):
+    ''' total assets against total liabilities and net assets, compared exactly, with the month label
+    ''' of the seeded client's year (month 12 of an April year is March).
+    ''' </summary>
+    <Collection("Database")>
+    Public Class KsBalanceCheckTests
+
+        Private Shared Function NewLogic() As ZaiKsYosoShikibetsuBusinessLogic
+            Dim context As New UserContextData() With {.JimushoID = "0001", .SubSystemID = "Zai"}
+            context.Komonsaki.NaibuID = 1
+            context.Komonsaki.FromJigyoNendo = #4/1/2026#
+            context.Komonsaki.ToJigyoNendo = #3/31/2027#
+            context.Komonsaki.ShimebiMonth = 3
+            context.Komonsaki.ShimebiDay = 31
+            Dim logic As New ZaiKsYosoShikibetsuBusinessLogic(context)
+            ' The seed has no element master; the two totals the check reads are given here.
+            Dim master = logic.YosoSikibetsuDs.M_ZaiYosoShikibetsu
+            For Each pair As String() In New String()() {New String() {"Shisan", "T5"}, New String() {"Fusaijunsisan", "T6"}}
+                Dim row As DataRow = master.NewRow()
+                row("JimushoID") = "0001"
+                row("YosoShikibetsuID") = pair(0)
+                row("KamokuKbn") = ZaiKsYosoShikibetsuBusinessLogic.Goukei
+                row("YosoKbn") = pair(1)
+                master.Rows.Add(row)
+            Next
+            Return logic
+        End Function
+
+        Private Shared Function Totals(ByVal shisan As Decimal, ByVal fusaiJunshisan As Decimal) As CZaiKessanshoZandakaData
+            Dim ds As New CZaiKessanshoZandakaData()
+            For Each pair As Object() In New Object()() {New Object() {"T5", shisan}, New Object() {"T6", fusaiJunshisan}}
+                Dim row As DataRow = ds.C_ZaiKessanshoZandaka.NewRow()
+                row("JimushoID") = "0001"
+                row("NaibuID") = 1
+                row("YosoKbn") = pair(0)
+                row("Zandaka") = pair(1)
+                ds.C_ZaiKessanshoZandaka.Rows.Add(row)
+            Next
+            Return ds
+        End Function
+
+        <Theory>
+        <InlineData(1000000, 1000000, 0)>
+        <InlineData(1000000, 999999, 1)>
+        Public Sub AssetsMustEqualLiabilitiesAndNetAssets(ByVal shisan As Integer, ByVal fusaiJunshisan As Integer, ByVal errorKbn As Integer)
+            Dim kessan As New ZaiKsKessanshoResultData() With {.ToTsukisu = 12}
+
+            NewLogic().CheckBalanceError(kessan, Totals(shisan, fusaiJunshisan))
+
+            Dim row = kessan.ZaiBalanceCheckDS.C_ZaiBalanceCheck(0)
+            Assert.Equal(errorKbn, row.BalanceErrorKbn)
+            Assert.Equal(CDec(shisan - fusaiJunshisan), row.Sagaku2)
+            Assert.Equal(3, row.Tsuki)
+        End Sub
+
+        ''' <summary>With two periods, the prior period out of balance alone is an error.</summary>
+        <Fact>
+        Public Sub PriorPeriodOutOfBalanceIsAnError()
+            Dim kessan As New ZaiKsKessanshoResultData() With {.ToTsukisu = 12}
+
+            NewLogic().CheckBalanceError(kessan, Totals(800D, 800D), Totals(700D, 650D))
+
+            Dim row = kessan.ZaiBalanceCheckDS.C_ZaiBalanceCheck(0)
+            Assert.Equal(CInt(ZaiKsYosoShikibetsuBusinessLogic.BalanceErrorKbn.ErrorAri), row.BalanceErrorKbn)
+            Assert.Equal(0D, row.Sagaku2)
+            Assert.Equal(50D, row.Sagaku1)
+        End Sub
+
+    End Class
+
+End Namespace
