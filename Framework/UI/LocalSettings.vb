@@ -1,5 +1,3 @@
-Imports System.Configuration
-
 Namespace Jalnorex.Ixvorio.Framework.UI
 
     ''' <summary>
@@ -19,7 +17,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Public ReadOnly Property AlwaysReplaceForm As Boolean
             Get
                 Dim value As Boolean
-                Return Boolean.TryParse(ConfigurationManager.AppSettings("AlwaysReplaceForm"), value) AndAlso value
+                Return Boolean.TryParse(Library.RegUtil.GetSettingString("AlwaysReplaceForm"), value) AndAlso value
             End Get
         End Property
 

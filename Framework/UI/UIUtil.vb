@@ -249,7 +249,6 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             s.ActivePosition = New GrapeCity.Win.ElTabelle.Position(s.ActivePosition.Column, row)
         End Sub
 
-        ''' <summary>警告音を鳴らします</summary>
         ''' <summary>アクティブな画面を再描画します。</summary>
         Public Shared Sub RefreshActiveForm()
             Dim f As Form = Form.ActiveForm
@@ -266,6 +265,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Return If(IO.File.Exists(path), path, String.Empty)
         End Function
 
+        ''' <summary>警告音を鳴らします</summary>
         Public Shared Sub JalnorexBeep()
             System.Media.SystemSounds.Beep.Play()
         End Sub
