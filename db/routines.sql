@@ -1381,3 +1381,2305 @@ RETURN (
                    G.KariKashiKbn, G.HyoKbn, G.LevelKbn, G.SeifuKbn, G.ShukeisakiNaibuID) AS A
 )
 GO
+
+-- UP_ZaiFwGetShiwakeMaisuCount: the journal counts of the sixteen periods of the month guide (C_ZaiTsukisuExpansion rows
+-- 1-16, the dates of period n in @ShiwakeDateBefore n - @ShiwakeDateAfter n), one row per period in that order, as
+-- ZaiFwShohizeiKbnGenponLogic pairs each row with the period at its index: ShiwakeCount the live vouchers
+-- (M_ZaiShiwakeDenpyo, DeleteKbn 0) other than monthly closing ones (KessanKbn 1), GetujiKessanShiwakeCount the live
+-- monthly closing vouchers, DeleteCount the deleted vouchers (DeleteKbn 1). Period 13 is the settlement month, on the
+-- dates of month 12: it counts the settlement vouchers (KessanKbn 2), the other periods the vouchers that are not.
+CREATE PROCEDURE UP_ZaiFwGetShiwakeMaisuCount
+    @JimushoID nvarchar(20),
+    @NaibuID int,
+    @ShiwakeDateBefore1 datetime,
+    @ShiwakeDateAfter1 datetime,
+    @ShiwakeDateBefore2 datetime,
+    @ShiwakeDateAfter2 datetime,
+    @ShiwakeDateBefore3 datetime,
+    @ShiwakeDateAfter3 datetime,
+    @ShiwakeDateBefore4 datetime,
+    @ShiwakeDateAfter4 datetime,
+    @ShiwakeDateBefore5 datetime,
+    @ShiwakeDateAfter5 datetime,
+    @ShiwakeDateBefore6 datetime,
+    @ShiwakeDateAfter6 datetime,
+    @ShiwakeDateBefore7 datetime,
+    @ShiwakeDateAfter7 datetime,
+    @ShiwakeDateBefore8 datetime,
+    @ShiwakeDateAfter8 datetime,
+    @ShiwakeDateBefore9 datetime,
+    @ShiwakeDateAfter9 datetime,
+    @ShiwakeDateBefore10 datetime,
+    @ShiwakeDateAfter10 datetime,
+    @ShiwakeDateBefore11 datetime,
+    @ShiwakeDateAfter11 datetime,
+    @ShiwakeDateBefore12 datetime,
+    @ShiwakeDateAfter12 datetime,
+    @ShiwakeDateBefore13 datetime,
+    @ShiwakeDateAfter13 datetime,
+    @ShiwakeDateBefore14 datetime,
+    @ShiwakeDateAfter14 datetime,
+    @ShiwakeDateBefore15 datetime,
+    @ShiwakeDateAfter15 datetime,
+    @ShiwakeDateBefore16 datetime,
+    @ShiwakeDateAfter16 datetime
+AS
+SELECT P.SortNumber,
+       COUNT(CASE WHEN D.DeleteKbn = 0 AND ISNULL(D.KessanKbn, '0') <> '1' THEN 1 END) AS ShiwakeCount,
+       COUNT(CASE WHEN D.DeleteKbn = 0 AND D.KessanKbn = '1' THEN 1 END) AS GetujiKessanShiwakeCount,
+       COUNT(CASE WHEN D.DeleteKbn = 1 THEN 1 END) AS DeleteCount
+  FROM (SELECT 1 AS SortNumber, @ShiwakeDateBefore1 AS KikanFrom, @ShiwakeDateAfter1 AS KikanTo
+            UNION ALL SELECT 2, @ShiwakeDateBefore2, @ShiwakeDateAfter2
+            UNION ALL SELECT 3, @ShiwakeDateBefore3, @ShiwakeDateAfter3
+            UNION ALL SELECT 4, @ShiwakeDateBefore4, @ShiwakeDateAfter4
+            UNION ALL SELECT 5, @ShiwakeDateBefore5, @ShiwakeDateAfter5
+            UNION ALL SELECT 6, @ShiwakeDateBefore6, @ShiwakeDateAfter6
+            UNION ALL SELECT 7, @ShiwakeDateBefore7, @ShiwakeDateAfter7
+            UNION ALL SELECT 8, @ShiwakeDateBefore8, @ShiwakeDateAfter8
+            UNION ALL SELECT 9, @ShiwakeDateBefore9, @ShiwakeDateAfter9
+            UNION ALL SELECT 10, @ShiwakeDateBefore10, @ShiwakeDateAfter10
+            UNION ALL SELECT 11, @ShiwakeDateBefore11, @ShiwakeDateAfter11
+            UNION ALL SELECT 12, @ShiwakeDateBefore12, @ShiwakeDateAfter12
+            UNION ALL SELECT 13, @ShiwakeDateBefore13, @ShiwakeDateAfter13
+            UNION ALL SELECT 14, @ShiwakeDateBefore14, @ShiwakeDateAfter14
+            UNION ALL SELECT 15, @ShiwakeDateBefore15, @ShiwakeDateAfter15
+            UNION ALL SELECT 16, @ShiwakeDateBefore16, @ShiwakeDateAfter16) AS P
+  LEFT JOIN M_ZaiShiwakeDenpyo AS D
+    ON D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID
+   AND CAST(D.DenpyoDate AS datetime) BETWEEN P.KikanFrom AND P.KikanTo
+   AND ((P.SortNumber = 13 AND D.KessanKbn = '2') OR (P.SortNumber <> 13 AND ISNULL(D.KessanKbn, '0') <> '2'))
+ GROUP BY P.SortNumber
+ ORDER BY P.SortNumber
+GO
+
+-- UF_ZaiShGetShiwakeZeiMeisai (helper of the consumption-tax totals): each side of each live voucher of the client
+-- (M_ZaiShiwakeDenpyo, DeleteKbn 0) dated @FromDate-@ToDate as one line: the side (Side '0' debit, '1' credit), its
+-- account, sub-account and department, tax category (KazeiKbn), rate (ZeiritsuKbn, with the rate of M_ZaiZeiritsu in force
+-- on the voucher date), input kind (InputKbn '1' tax kept apart, else tax included), the voucher amount (Kingaku) and the
+-- side's tax (KariUkeShohizei + KariBaraiShohizei), both signed + on the side the category stands on
+-- (M_ZaiKazeiKbn.KariKashiKbn) and - on the other (a return); SideKingaku the amount as it stands on the side. Settlement vouchers (KessanKbn 2) only when @IsKessan is '1';
+-- the vouchers whose SerialNumber is in the comma-separated @ErrorSerialNumber (the error vouchers the user set aside)
+-- are left out.
+CREATE FUNCTION UF_ZaiShGetShiwakeZeiMeisai (@JimushoID nvarchar(20), @NaibuID int, @FromDate datetime, @ToDate datetime,
+    @IsKessan nvarchar(2), @ErrorSerialNumber nvarchar(max))
+RETURNS TABLE
+AS
+RETURN (
+    SELECT S.SerialNumber, S.DenpyoDate, S.KessanKbn, S.Side, S.KamokuNaibuID, S.HojoNaibuID, S.BumonNaibuID,
+           S.KazeiKbn, S.ZeiritsuKbn, S.InputKbn,
+           ISNULL(Z.Zeiritsu, 0) AS Zeiritsu, ISNULL(Z.NationalTexRate, 0) AS NationalTexRate, ISNULL(Z.IsReducedTax, 0) AS IsReducedTax,
+           CASE WHEN C.KariKashiKbn IS NULL OR C.KariKashiKbn = S.Side THEN 1 ELSE -1 END * S.Kingaku AS Kingaku,
+           CASE WHEN C.KariKashiKbn IS NULL OR C.KariKashiKbn = S.Side THEN 1 ELSE -1 END * S.Zeigaku AS Zeigaku,
+           S.Kingaku AS SideKingaku
+      FROM (SELECT D.SerialNumber, CAST(D.DenpyoDate AS datetime) AS DenpyoDate, D.KessanKbn, '0' AS Side,
+                   D.KariKamokuNaibuID AS KamokuNaibuID, D.KariHojoNaibuID AS HojoNaibuID, D.KariBumonNaibuID AS BumonNaibuID,
+                   ISNULL(D.KariKazeiKbn, 0) AS KazeiKbn, D.KariZeiritsuKbn AS ZeiritsuKbn, D.KariInputKbn AS InputKbn,
+                   ISNULL(D.Kingaku, 0) AS Kingaku, ISNULL(D.KariKariUkeShohizei, 0) + ISNULL(D.KariKariBaraiShohizei, 0) AS Zeigaku
+              FROM M_ZaiShiwakeDenpyo AS D
+             WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0 AND D.KariKamokuNaibuID IS NOT NULL
+            UNION ALL
+            SELECT D.SerialNumber, CAST(D.DenpyoDate AS datetime), D.KessanKbn, '1',
+                   D.KashiKamokuNaibuID, D.KashiHojoNaibuID, D.KashiBumonNaibuID,
+                   ISNULL(D.KashiKazeiKbn, 0), D.KashiZeiritsuKbn, D.KashiInputKbn,
+                   ISNULL(D.Kingaku, 0), ISNULL(D.KashiKariUkeShohizei, 0) + ISNULL(D.KashiKariBaraiShohizei, 0)
+              FROM M_ZaiShiwakeDenpyo AS D
+             WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0 AND D.KashiKamokuNaibuID IS NOT NULL) AS S
+      LEFT JOIN M_ZaiKazeiKbn AS C ON C.JimushoID = @JimushoID AND C.NaibuID = @NaibuID AND C.KazeiKbn = S.KazeiKbn
+      LEFT JOIN M_ZaiZeiritsu AS Z ON Z.JimushoID = @JimushoID AND Z.ZeiritsuKbn = S.ZeiritsuKbn
+                                  AND S.DenpyoDate BETWEEN Z.ZeiritsuTekiyoKikanFrom AND Z.ZeiritsuTekiyoKikanTo
+     WHERE S.DenpyoDate BETWEEN @FromDate AND @ToDate
+       AND (ISNULL(S.KessanKbn, '0') <> '2' OR @IsKessan = '1')
+       AND CAST(S.SerialNumber AS nvarchar(20)) NOT IN (SELECT E.Item FROM UF_FwkSplitText(@ErrorSerialNumber) AS E)
+)
+GO
+
+-- UF_ZaiShGetDenpyoShukeiBase: the consumption-tax totals of the vouchers dated @FromDate-@ToDate
+-- (UF_ZaiShGetShiwakeZeiMeisai; settlement vouchers when @IsKessan is '1'; the error vouchers of @ErrorSerialNumber left
+-- out) per tax category and rate, in the columns of C_ZaiTotalShohizeiDenpyoKekkaInfo / C_ZaiYosokuTotalShohizeiInfo:
+-- ZeikomiKingaku the amounts with their tax (an amount whose tax is kept apart, InputKbn '1', plus that tax),
+-- ZeigakuKingaku the tax, ZeinukiKingaku the amounts without it; FurikaegozeinukiKingaku and FurikaeshohizeiKingaku the
+-- same after the tax has been moved out (the journal keeps the tax on each side, so they equal ZeinukiKingaku and
+-- ZeigakuKingaku); SonotaKingakku 0. Categories 0 (outside the tax) are left out. IsAfterKeikasochi is 0: no transitional
+-- measure is kept in the journal. @YosokuKbn is taken and not used: both lists have these columns.
+CREATE FUNCTION UF_ZaiShGetDenpyoShukeiBase (@JimushoID nvarchar(20), @NaibuID int, @ToJigyoNendo datetime, @FromDate datetime,
+    @ToDate datetime, @IsKessan nvarchar(2), @YosokuKbn int, @ErrorSerialNumber nvarchar(max))
+RETURNS TABLE
+AS
+RETURN (
+    SELECT M.KazeiKbn, ISNULL(M.ZeiritsuKbn, '') AS ZeiritsuKbn, M.Zeiritsu, CAST(0 AS bit) AS IsAfterKeikasochi,
+           SUM(M.Kingaku + CASE WHEN M.InputKbn = '1' THEN M.Zeigaku ELSE 0 END) AS ZeikomiKingaku,
+           SUM(M.Kingaku - CASE WHEN M.InputKbn = '1' THEN 0 ELSE M.Zeigaku END) AS ZeinukiKingaku,
+           SUM(M.Zeigaku) AS ZeigakuKingaku,
+           SUM(M.Kingaku - CASE WHEN M.InputKbn = '1' THEN 0 ELSE M.Zeigaku END) AS FurikaegozeinukiKingaku,
+           SUM(M.Zeigaku) AS FurikaeshohizeiKingaku,
+           0 AS SonotaKingakku
+      FROM UF_ZaiShGetShiwakeZeiMeisai(@JimushoID, @NaibuID, @FromDate, @ToDate, @IsKessan, @ErrorSerialNumber) AS M
+     WHERE M.KazeiKbn <> 0
+     GROUP BY M.KazeiKbn, M.ZeiritsuKbn, M.Zeiritsu
+)
+GO
+
+-- UF_ZaiShGetDenpyoShukei: UF_ZaiShGetDenpyoShukeiBase over the months @FromMonth-@ToMonth (1-12 from the first day of the
+-- fiscal year that ends @ToJigyoNendo; 13 the settlement month, on the dates of month 12; 14-16 the months after the year).
+-- The settlement vouchers count when the months hold 13.
+CREATE FUNCTION UF_ZaiShGetDenpyoShukei (@JimushoID nvarchar(20), @NaibuID int, @ToJigyoNendo datetime, @FromMonth int,
+    @ToMonth int, @YosokuKbn int, @ErrorSerialNumber nvarchar(max))
+RETURNS TABLE
+AS
+RETURN (
+    SELECT B.*
+      FROM UF_ZaiShGetDenpyoShukeiBase(@JimushoID, @NaibuID, @ToJigyoNendo,
+               DATEADD(month, CASE WHEN CAST(@FromMonth AS int) > 13 THEN CAST(@FromMonth AS int) - 1 WHEN CAST(@FromMonth AS int) = 13 THEN 12 ELSE CAST(@FromMonth AS int) END - 1, DATEADD(day, 1, DATEADD(year, -1, CAST(@ToJigyoNendo AS datetime)))),
+               DATEADD(day, -1, DATEADD(month, CASE WHEN CAST(@ToMonth AS int) > 13 THEN CAST(@ToMonth AS int) - 1 WHEN CAST(@ToMonth AS int) = 13 THEN 12 ELSE CAST(@ToMonth AS int) END, DATEADD(day, 1, DATEADD(year, -1, CAST(@ToJigyoNendo AS datetime))))),
+               CASE WHEN CAST(@FromMonth AS int) <= 13 AND CAST(@ToMonth AS int) >= 13 THEN '1' ELSE '0' END, @YosokuKbn, @ErrorSerialNumber) AS B
+)
+GO
+
+-- UF_ZaiShGetDenpyoUchiwakeBase: the consumption-tax totals of the vouchers dated @FromDate-@ToDate
+-- (UF_ZaiShGetShiwakeZeiMeisai; settlement vouchers when @IsKessan is '1'; the error vouchers left out) per tax category,
+-- rate and account, and sub-account when @HojoMeisaiKbn is '1', in the columns of C_ZaiShohizeiUchiwakeShukeiInfo. Taxable
+-- lines: an amount whose tax is kept apart (InputKbn '1') goes to ZeinukiTorihikiKingaku with its tax in
+-- ZeinukiTorihikiShohizei, the others to ZeikomiTorihikiKingaku (...Kari/...Kashi by side) with their tax in
+-- ZeikomiTorihikiFurikaeShohizei. The other columns hold the amounts of their categories: Yushutsu 30-31 (exports),
+-- HiKazeiYushutsu 32-33, HiKazeiUriage 34-35, YukashokenJyoto 36, HiKazeiShiire 72, ZeigaiTorihiki 0 (outside the tax),
+-- TokuteiKazeiShiire 42-43, 52-53, 62-63. @KiKbn, @JigyoKbnFlg and @IsNenIkkatsu are taken and not used: the dates
+-- give the period, and the journal keeps no business kind apart from the category.
+CREATE FUNCTION UF_ZaiShGetDenpyoUchiwakeBase (@JimushoID nvarchar(20), @NaibuID int, @ToJigyoNendo datetime, @KiKbn int,
+    @FromDate datetime, @ToDate datetime, @IsKessan nvarchar(2), @JigyoKbnFlg bit, @HojoMeisaiKbn nvarchar(2), @IsNenIkkatsu bit,
+    @ErrorSerialNumber nvarchar(max))
+RETURNS TABLE
+AS
+RETURN (
+    SELECT A.KazeiKbn, A.KamokuNaibuID, A.HojoNaibuID, A.ZeiritsuKbn, A.Zeiritsu, A.NationalTexRate, A.IsReducedTax,
+           K.KamokuCode, K.KamokuCodeChar, K.HyojiName, ISNULL(H.HojoCode, '') AS HojoCode, ISNULL(H.HyojiName, '') AS HojoHyojiName,
+           K.KariKashiKbn, K.BSPLKbn, CASE WHEN A.HojoNaibuID = 0 THEN '0' ELSE '2' END AS KamokuKbn,
+           CAST(ISNULL(NULLIF(LEFT(K.YosoKbn, 1), ''), '0') AS int) AS YosoShurui,
+           A.ZeinukiTorihikiKingaku, A.ZeinukiTorihikiShohizei, A.ZeikomiTorihikiKingaku, A.ZeikomiTorihikiKingakuKari,
+           A.ZeikomiTorihikiKingakuKashi, A.ZeikomiTorihikiFurikaeShohizei, A.ZeikomiTorihikiFurikaeShohizeiKari,
+           A.ZeikomiTorihikiFurikaeShohizeiKashi, A.Yushutsu, A.HiKazeiYushutsu, A.HiKazeiUriage, A.HiKazeiShiire,
+           A.YukashokenJyoto, A.ZeigaiTorihiki, A.TokuteiKazeiShiire
+      FROM (SELECT M.KazeiKbn, M.KamokuNaibuID,
+                   CASE WHEN @HojoMeisaiKbn = '1' THEN ISNULL(M.HojoNaibuID, 0) ELSE 0 END AS HojoNaibuID,
+                   ISNULL(M.ZeiritsuKbn, '') AS ZeiritsuKbn, M.Zeiritsu, M.NationalTexRate, M.IsReducedTax,
+                   SUM(CASE WHEN M.Zeiritsu <> 0 AND M.InputKbn = '1' THEN M.Kingaku ELSE 0 END) AS ZeinukiTorihikiKingaku,
+                   SUM(CASE WHEN M.Zeiritsu <> 0 AND M.InputKbn = '1' THEN M.Zeigaku ELSE 0 END) AS ZeinukiTorihikiShohizei,
+                   SUM(CASE WHEN M.Zeiritsu <> 0 AND ISNULL(M.InputKbn, '0') <> '1' THEN M.Kingaku ELSE 0 END) AS ZeikomiTorihikiKingaku,
+                   SUM(CASE WHEN M.Zeiritsu <> 0 AND ISNULL(M.InputKbn, '0') <> '1' AND M.Side = '0' THEN M.Kingaku ELSE 0 END) AS ZeikomiTorihikiKingakuKari,
+                   SUM(CASE WHEN M.Zeiritsu <> 0 AND ISNULL(M.InputKbn, '0') <> '1' AND M.Side = '1' THEN M.Kingaku ELSE 0 END) AS ZeikomiTorihikiKingakuKashi,
+                   SUM(CASE WHEN M.Zeiritsu <> 0 AND ISNULL(M.InputKbn, '0') <> '1' THEN M.Zeigaku ELSE 0 END) AS ZeikomiTorihikiFurikaeShohizei,
+                   SUM(CASE WHEN M.Zeiritsu <> 0 AND ISNULL(M.InputKbn, '0') <> '1' AND M.Side = '0' THEN M.Zeigaku ELSE 0 END) AS ZeikomiTorihikiFurikaeShohizeiKari,
+                   SUM(CASE WHEN M.Zeiritsu <> 0 AND ISNULL(M.InputKbn, '0') <> '1' AND M.Side = '1' THEN M.Zeigaku ELSE 0 END) AS ZeikomiTorihikiFurikaeShohizeiKashi,
+                   SUM(CASE WHEN M.KazeiKbn IN (30, 31) THEN M.Kingaku ELSE 0 END) AS Yushutsu,
+                   SUM(CASE WHEN M.KazeiKbn IN (32, 33) THEN M.Kingaku ELSE 0 END) AS HiKazeiYushutsu,
+                   SUM(CASE WHEN M.KazeiKbn IN (34, 35) THEN M.Kingaku ELSE 0 END) AS HiKazeiUriage,
+                   SUM(CASE WHEN M.KazeiKbn = 72 THEN M.Kingaku ELSE 0 END) AS HiKazeiShiire,
+                   SUM(CASE WHEN M.KazeiKbn = 36 THEN M.Kingaku ELSE 0 END) AS YukashokenJyoto,
+                   SUM(CASE WHEN M.KazeiKbn = 0 THEN M.Kingaku ELSE 0 END) AS ZeigaiTorihiki,
+                   SUM(CASE WHEN M.KazeiKbn IN (42, 43, 52, 53, 62, 63) THEN M.Kingaku ELSE 0 END) AS TokuteiKazeiShiire
+              FROM UF_ZaiShGetShiwakeZeiMeisai(@JimushoID, @NaibuID, @FromDate, @ToDate, @IsKessan, @ErrorSerialNumber) AS M
+             GROUP BY M.KazeiKbn, M.KamokuNaibuID, CASE WHEN @HojoMeisaiKbn = '1' THEN ISNULL(M.HojoNaibuID, 0) ELSE 0 END,
+                      M.ZeiritsuKbn, M.Zeiritsu, M.NationalTexRate, M.IsReducedTax) AS A
+      JOIN M_ZaiKanjoKamoku AS K ON K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID AND K.KamokuNaibuID = A.KamokuNaibuID
+      LEFT JOIN M_ZaiHojoKamoku AS H ON H.JimushoID = @JimushoID AND H.NaibuID = @NaibuID AND H.KamokuNaibuID = A.KamokuNaibuID
+                                    AND H.HojoNaibuID = A.HojoNaibuID
+)
+GO
+
+-- UF_ZaiShGetDenpyoUchiwake: UF_ZaiShGetDenpyoUchiwakeBase over the months @FromMonth-@ToMonth of the year @KiKbn (1 the
+-- fiscal year that ends @ToJigyoNendo, 0 the year after it, 2-5 one to four years before it; months 1-12 from its first
+-- day, 13 the settlement month on the dates of month 12, 14-16 the months after the year). Settlement vouchers count
+-- when @KessanShiwakeKbn is 1.
+CREATE FUNCTION UF_ZaiShGetDenpyoUchiwake (@JimushoID nvarchar(20), @NaibuID int, @ToJigyoNendo datetime, @KiKbn int,
+    @FromMonth int, @ToMonth int, @JigyoKbnFlg bit, @KessanShiwakeKbn bit, @HojoMeisaiKbn nvarchar(2), @ErrorSerialNumber nvarchar(max))
+RETURNS TABLE
+AS
+RETURN (
+    SELECT B.*
+      FROM UF_ZaiShGetDenpyoUchiwakeBase(@JimushoID, @NaibuID, @ToJigyoNendo, @KiKbn,
+               DATEADD(month, CASE WHEN CAST(@FromMonth AS int) > 13 THEN CAST(@FromMonth AS int) - 1 WHEN CAST(@FromMonth AS int) = 13 THEN 12 ELSE CAST(@FromMonth AS int) END - 1, DATEADD(day, 1, DATEADD(year, CASE WHEN CAST(@KiKbn AS int) = 0 THEN 0 ELSE -CAST(@KiKbn AS int) END, CAST(@ToJigyoNendo AS datetime)))),
+               DATEADD(day, -1, DATEADD(month, CASE WHEN CAST(@ToMonth AS int) > 13 THEN CAST(@ToMonth AS int) - 1 WHEN CAST(@ToMonth AS int) = 13 THEN 12 ELSE CAST(@ToMonth AS int) END, DATEADD(day, 1, DATEADD(year, CASE WHEN CAST(@KiKbn AS int) = 0 THEN 0 ELSE -CAST(@KiKbn AS int) END, CAST(@ToJigyoNendo AS datetime))))),
+               CASE WHEN CAST(@KessanShiwakeKbn AS int) = 1 THEN '1' ELSE '0' END, @JigyoKbnFlg, @HojoMeisaiKbn, 0, @ErrorSerialNumber) AS B
+)
+GO
+
+
+-- UF_ZaiShGetKamokuShukeihyo: the consumption-tax account summary of the months @FromMonth-@ToMonth of the year @KiKbn (as
+-- UF_ZaiShGetDenpyoUchiwake, the year from M_CmmKomonsakiInfo.ToJigyoNendo), in the columns of C_ZaiShKamokuShukeiMeisai:
+-- one row per account in use (M_ZaiKanjoKamoku.ShiyoKbn 1), and per sub-account when @HojoMeisaiKbn is '1' (KamokuKbn '2'),
+-- with the period's change of the account (KichuZogengaku: debit - credit for a debit account, credit - debit for a credit
+-- account) and the amounts of its journal lines (UF_ZaiShGetShiwakeZeiMeisai) by tax category: FukazeiTorihiki 0,
+-- YushutsuTorihiki 30-33, HikazeiTorihiki 34-36 and 72, TokuteiKazeiShiire 42-43, 52-53, 62-63, and the taxable sales
+-- (10-26, 37, 70), taxable imports (45, 46, 55, 65, 66) and taxable purchases (40-41, 44, 50-51, 54, 60-61, 64 and their
+-- 80%/50% forms) in total and by the national rate of their tax rate (3, 4, 6.3, 6.24, 7.8 %). UriageShiireKbn '0' for a
+-- credit account (sales side), '1' for a debit account; the layout columns (HyoKbn from TotalHyoKbn, GyoRenban the account
+-- code, NameKbn, NameKakkoKbn, KasenKbn '0', no given names, GokeiKamokuKbn '0') are those of a plain account line.
+-- @JigyoKbnFlg is taken and not used.
+CREATE FUNCTION UF_ZaiShGetKamokuShukeihyo (@JimushoID nvarchar(20), @NaibuID int, @KiKbn int, @FromMonth int, @ToMonth int,
+    @JigyoKbnFlg bit, @KessanShiwakeKbn bit, @HojoMeisaiKbn nvarchar(2), @ErrorSerialNumber nvarchar(max))
+RETURNS TABLE
+AS
+RETURN (
+    SELECT K.YosoKbn, K.KamokuNaibuID, L.HojoNaibuID, K.KamokuCode, K.KamokuCodeChar, K.HyojiName,
+           ISNULL(H.HojoCode, '') AS HojoCode, ISNULL(H.HyojiName, '') AS HojoHyojiName, K.BSPLKbn,
+           CASE WHEN L.HojoNaibuID = 0 THEN '0' ELSE '2' END AS KamokuKbn,
+           CASE WHEN K.KariKashiKbn = '1' THEN -1 ELSE 1 END * ISNULL(A.KariKashiSagaku, 0) AS KichuZogengaku,
+           ISNULL(A.FukazeiTorihiki, 0) AS FukazeiTorihiki, ISNULL(A.YushutsuTorihiki, 0) AS YushutsuTorihiki, ISNULL(A.HikazeiTorihiki, 0) AS HikazeiTorihiki, ISNULL(A.TokuteiKazeiShiire, 0) AS TokuteiKazeiShiire, ISNULL(A.KazeiTorihikiTotal, 0) AS KazeiTorihikiTotal, ISNULL(A.KazeiTorihiki3percent, 0) AS KazeiTorihiki3percent, ISNULL(A.KazeiTorihiki4percent, 0) AS KazeiTorihiki4percent, ISNULL(A.KazeiTorihiki6_3percent, 0) AS KazeiTorihiki6_3percent, ISNULL(A.KazeiTorihiki6_24percent, 0) AS KazeiTorihiki6_24percent, ISNULL(A.KazeiTorihiki7_8percent, 0) AS KazeiTorihiki7_8percent, ISNULL(A.KazeiKamotsuTotal, 0) AS KazeiKamotsuTotal, ISNULL(A.KazeiKamotsu3percent, 0) AS KazeiKamotsu3percent, ISNULL(A.KazeiKamotsu4percent, 0) AS KazeiKamotsu4percent, ISNULL(A.KazeiKamotsu6_3percent, 0) AS KazeiKamotsu6_3percent, ISNULL(A.KazeiKamotsu6_24percent, 0) AS KazeiKamotsu6_24percent, ISNULL(A.KazeiKamotsu7_8percent, 0) AS KazeiKamotsu7_8percent, ISNULL(A.KazeiShiireTotal, 0) AS KazeiShiireTotal, ISNULL(A.KazeiShiire3percent, 0) AS KazeiShiire3percent, ISNULL(A.KazeiShiire4percent, 0) AS KazeiShiire4percent, ISNULL(A.KazeiShiire6_3percent, 0) AS KazeiShiire6_3percent, ISNULL(A.KazeiShiire6_24percent, 0) AS KazeiShiire6_24percent, ISNULL(A.KazeiShiire7_8percent, 0) AS KazeiShiire7_8percent, ISNULL(A.TokuteiKazeiShiireTotal, 0) AS TokuteiKazeiShiireTotal, ISNULL(A.TokuteiKazeiShiire6_3percent, 0) AS TokuteiKazeiShiire6_3percent, ISNULL(A.TokuteiKazeiShiire6_24percent, 0) AS TokuteiKazeiShiire6_24percent, ISNULL(A.TokuteiKazeiShiire7_8percent, 0) AS TokuteiKazeiShiire7_8percent,
+           CASE WHEN K.KariKashiKbn = '1' THEN '0' ELSE '1' END AS UriageShiireKbn,
+           CAST(ISNULL(NULLIF(K.TotalHyoKbn, ''), '0') AS int) AS HyoKbn, K.KamokuCode AS GyoRenban, '0' AS NameKbn, '' AS ShiteiHyojiNameH,
+           '0' AS NameKakkoKbn, '0' AS KasenKbn, '' AS GokeiHyojiName, '0' AS GokeiKamokuKbn
+      FROM M_ZaiKanjoKamoku AS K
+      JOIN (SELECT K0.KamokuNaibuID, 0 AS HojoNaibuID
+              FROM M_ZaiKanjoKamoku AS K0
+             WHERE K0.JimushoID = @JimushoID AND K0.NaibuID = @NaibuID
+            UNION ALL
+            SELECT H0.KamokuNaibuID, H0.HojoNaibuID
+              FROM M_ZaiHojoKamoku AS H0
+             WHERE H0.JimushoID = @JimushoID AND H0.NaibuID = @NaibuID AND @HojoMeisaiKbn = '1') AS L ON L.KamokuNaibuID = K.KamokuNaibuID
+      LEFT JOIN M_ZaiHojoKamoku AS H ON H.JimushoID = @JimushoID AND H.NaibuID = @NaibuID AND H.KamokuNaibuID = L.KamokuNaibuID
+                                    AND H.HojoNaibuID = L.HojoNaibuID
+      LEFT JOIN (SELECT M.KamokuNaibuID, CASE WHEN @HojoMeisaiKbn = '1' THEN ISNULL(M.HojoNaibuID, 0) ELSE 0 END AS HojoNaibuID,
+                   SUM(CASE WHEN M.Side = '0' THEN M.SideKingaku ELSE -M.SideKingaku END) AS KariKashiSagaku,
+                   SUM(CASE WHEN M.KazeiKbn = 0 THEN M.Kingaku ELSE 0 END) AS FukazeiTorihiki,
+                   SUM(CASE WHEN M.KazeiKbn BETWEEN 30 AND 33 THEN M.Kingaku ELSE 0 END) AS YushutsuTorihiki,
+                   SUM(CASE WHEN M.KazeiKbn IN (34, 35, 36, 72) THEN M.Kingaku ELSE 0 END) AS HikazeiTorihiki,
+                   SUM(CASE WHEN M.KazeiKbn IN (42, 43, 52, 53, 62, 63) THEN M.Kingaku ELSE 0 END) AS TokuteiKazeiShiire,
+                   SUM(CASE WHEN M.KazeiKbn BETWEEN 10 AND 26 OR M.KazeiKbn IN (37, 70) THEN M.Kingaku ELSE 0 END) AS KazeiTorihikiTotal,
+                   SUM(CASE WHEN (M.KazeiKbn BETWEEN 10 AND 26 OR M.KazeiKbn IN (37, 70)) AND M.NationalTexRate = 3 THEN M.Kingaku ELSE 0 END) AS KazeiTorihiki3percent,
+                   SUM(CASE WHEN (M.KazeiKbn BETWEEN 10 AND 26 OR M.KazeiKbn IN (37, 70)) AND M.NationalTexRate = 4 THEN M.Kingaku ELSE 0 END) AS KazeiTorihiki4percent,
+                   SUM(CASE WHEN (M.KazeiKbn BETWEEN 10 AND 26 OR M.KazeiKbn IN (37, 70)) AND M.NationalTexRate = 6.3 THEN M.Kingaku ELSE 0 END) AS KazeiTorihiki6_3percent,
+                   SUM(CASE WHEN (M.KazeiKbn BETWEEN 10 AND 26 OR M.KazeiKbn IN (37, 70)) AND M.NationalTexRate = 6.24 THEN M.Kingaku ELSE 0 END) AS KazeiTorihiki6_24percent,
+                   SUM(CASE WHEN (M.KazeiKbn BETWEEN 10 AND 26 OR M.KazeiKbn IN (37, 70)) AND M.NationalTexRate = 7.8 THEN M.Kingaku ELSE 0 END) AS KazeiTorihiki7_8percent,
+                   SUM(CASE WHEN M.KazeiKbn IN (45, 46, 55, 65, 66) THEN M.Kingaku ELSE 0 END) AS KazeiKamotsuTotal,
+                   SUM(CASE WHEN (M.KazeiKbn IN (45, 46, 55, 65, 66)) AND M.NationalTexRate = 3 THEN M.Kingaku ELSE 0 END) AS KazeiKamotsu3percent,
+                   SUM(CASE WHEN (M.KazeiKbn IN (45, 46, 55, 65, 66)) AND M.NationalTexRate = 4 THEN M.Kingaku ELSE 0 END) AS KazeiKamotsu4percent,
+                   SUM(CASE WHEN (M.KazeiKbn IN (45, 46, 55, 65, 66)) AND M.NationalTexRate = 6.3 THEN M.Kingaku ELSE 0 END) AS KazeiKamotsu6_3percent,
+                   SUM(CASE WHEN (M.KazeiKbn IN (45, 46, 55, 65, 66)) AND M.NationalTexRate = 6.24 THEN M.Kingaku ELSE 0 END) AS KazeiKamotsu6_24percent,
+                   SUM(CASE WHEN (M.KazeiKbn IN (45, 46, 55, 65, 66)) AND M.NationalTexRate = 7.8 THEN M.Kingaku ELSE 0 END) AS KazeiKamotsu7_8percent,
+                   SUM(CASE WHEN M.KazeiKbn % 100 IN (40, 41, 50, 51, 60, 61, 44, 54, 64) THEN M.Kingaku ELSE 0 END) AS KazeiShiireTotal,
+                   SUM(CASE WHEN (M.KazeiKbn % 100 IN (40, 41, 50, 51, 60, 61, 44, 54, 64)) AND M.NationalTexRate = 3 THEN M.Kingaku ELSE 0 END) AS KazeiShiire3percent,
+                   SUM(CASE WHEN (M.KazeiKbn % 100 IN (40, 41, 50, 51, 60, 61, 44, 54, 64)) AND M.NationalTexRate = 4 THEN M.Kingaku ELSE 0 END) AS KazeiShiire4percent,
+                   SUM(CASE WHEN (M.KazeiKbn % 100 IN (40, 41, 50, 51, 60, 61, 44, 54, 64)) AND M.NationalTexRate = 6.3 THEN M.Kingaku ELSE 0 END) AS KazeiShiire6_3percent,
+                   SUM(CASE WHEN (M.KazeiKbn % 100 IN (40, 41, 50, 51, 60, 61, 44, 54, 64)) AND M.NationalTexRate = 6.24 THEN M.Kingaku ELSE 0 END) AS KazeiShiire6_24percent,
+                   SUM(CASE WHEN (M.KazeiKbn % 100 IN (40, 41, 50, 51, 60, 61, 44, 54, 64)) AND M.NationalTexRate = 7.8 THEN M.Kingaku ELSE 0 END) AS KazeiShiire7_8percent,
+                   SUM(CASE WHEN M.KazeiKbn IN (42, 43, 52, 53, 62, 63) THEN M.Kingaku ELSE 0 END) AS TokuteiKazeiShiireTotal,
+                   SUM(CASE WHEN (M.KazeiKbn IN (42, 43, 52, 53, 62, 63)) AND M.NationalTexRate = 6.3 THEN M.Kingaku ELSE 0 END) AS TokuteiKazeiShiire6_3percent,
+                   SUM(CASE WHEN (M.KazeiKbn IN (42, 43, 52, 53, 62, 63)) AND M.NationalTexRate = 6.24 THEN M.Kingaku ELSE 0 END) AS TokuteiKazeiShiire6_24percent,
+                   SUM(CASE WHEN (M.KazeiKbn IN (42, 43, 52, 53, 62, 63)) AND M.NationalTexRate = 7.8 THEN M.Kingaku ELSE 0 END) AS TokuteiKazeiShiire7_8percent
+              FROM UF_ZaiShGetShiwakeZeiMeisai(@JimushoID, @NaibuID,
+                       (SELECT DATEADD(month, CASE WHEN CAST(@FromMonth AS int) > 13 THEN CAST(@FromMonth AS int) - 1 WHEN CAST(@FromMonth AS int) = 13 THEN 12 ELSE CAST(@FromMonth AS int) END - 1, DATEADD(day, 1, DATEADD(year, CASE WHEN CAST(@KiKbn AS int) = 0 THEN 0 ELSE -CAST(@KiKbn AS int) END, CAST(C.ToJigyoNendo AS datetime)))) FROM M_CmmKomonsakiInfo AS C WHERE C.JimushoID = @JimushoID AND C.NaibuID = @NaibuID),
+                       (SELECT DATEADD(day, -1, DATEADD(month, CASE WHEN CAST(@ToMonth AS int) > 13 THEN CAST(@ToMonth AS int) - 1 WHEN CAST(@ToMonth AS int) = 13 THEN 12 ELSE CAST(@ToMonth AS int) END, DATEADD(day, 1, DATEADD(year, CASE WHEN CAST(@KiKbn AS int) = 0 THEN 0 ELSE -CAST(@KiKbn AS int) END, CAST(C.ToJigyoNendo AS datetime))))) FROM M_CmmKomonsakiInfo AS C WHERE C.JimushoID = @JimushoID AND C.NaibuID = @NaibuID),
+                       CASE WHEN CAST(@KessanShiwakeKbn AS int) = 1 THEN '1' ELSE '0' END, @ErrorSerialNumber) AS M
+             GROUP BY M.KamokuNaibuID, CASE WHEN @HojoMeisaiKbn = '1' THEN ISNULL(M.HojoNaibuID, 0) ELSE 0 END) AS A
+        ON A.KamokuNaibuID = L.KamokuNaibuID AND A.HojoNaibuID = L.HojoNaibuID
+     WHERE K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID AND K.ShiyoKbn = '1'
+)
+GO
+
+-- UP_ZaiShKamikiKazeiUriageKyuyoShiharaiShukei: one row in the columns of C_ZaiShohizeiKentoTokuteiKikan for the first six
+-- months of the client's fiscal year (M_CmmKomonsakiInfo.FromJigyoNendo, the specified period of the tax-liability test),
+-- settlement vouchers left out: KamikiKazeiUriage the taxable sales without their tax (categories 10-16 less the returns
+-- 20-26, as UF_ZaiShGetDenpyoShukeiBase totals them), KamikiKyuyoShiharaiGaku the salaries paid: debit - credit of the
+-- accounts in the ranges of officers' pay, wages and salaries (M_ZaiYosoShikibetsu, KamokuKbn '0', RangeYakuinhoshu,
+-- RangeKyuryochingin, RangeKyuyohi: the account's YosoKbn starts with the range's; an account counts once).
+-- @ShoriKbn (0 journal entry, 1 settlement) and @UserID are taken and not used.
+CREATE PROCEDURE UP_ZaiShKamikiKazeiUriageKyuyoShiharaiShukei
+    @JimushoID nvarchar(20),
+    @NaibuID int,
+    @ShoriKbn nvarchar(2),
+    @UserID nvarchar(20)
+AS
+SELECT ISNULL((SELECT SUM(CASE WHEN B.KazeiKbn BETWEEN 20 AND 26 THEN -B.ZeinukiKingaku ELSE B.ZeinukiKingaku END)
+                 FROM UF_ZaiShGetDenpyoShukeiBase(@JimushoID, @NaibuID, NULL,
+                          (SELECT CAST(K.FromJigyoNendo AS datetime) FROM M_CmmKomonsakiInfo AS K WHERE K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID),
+                          (SELECT DATEADD(day, -1, DATEADD(month, 6, CAST(K.FromJigyoNendo AS datetime))) FROM M_CmmKomonsakiInfo AS K WHERE K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID),
+                          '0', 0, '') AS B
+                WHERE B.KazeiKbn BETWEEN 10 AND 16 OR B.KazeiKbn BETWEEN 20 AND 26), 0) AS KamikiKazeiUriage,
+       ISNULL((SELECT SUM(CASE WHEN M.Side = '0' THEN M.SideKingaku ELSE -M.SideKingaku END)
+                 FROM UF_ZaiShGetShiwakeZeiMeisai(@JimushoID, @NaibuID,
+                          (SELECT CAST(K.FromJigyoNendo AS datetime) FROM M_CmmKomonsakiInfo AS K WHERE K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID),
+                          (SELECT DATEADD(day, -1, DATEADD(month, 6, CAST(K.FromJigyoNendo AS datetime))) FROM M_CmmKomonsakiInfo AS K WHERE K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID),
+                          '0', '') AS M
+                 JOIN M_ZaiKanjoKamoku AS A ON A.JimushoID = @JimushoID AND A.NaibuID = @NaibuID AND A.KamokuNaibuID = M.KamokuNaibuID
+                WHERE EXISTS (SELECT 1 FROM M_ZaiYosoShikibetsu AS E
+                               WHERE E.JimushoID = @JimushoID AND E.KamokuKbn = '0' AND E.YosoKbn <> ''
+                                 AND E.YosoShikibetsuID IN ('RangeYakuinhoshu', 'RangeKyuryochingin', 'RangeKyuyohi')
+                                 AND A.YosoKbn LIKE E.YosoKbn + '%')), 0) AS KamikiKyuyoShiharaiGaku
+GO
+
+-- UP_ZaiShGetKentoShukei: one row in the columns of C_ZaiShohizeiKentoShukei for the client's fiscal year
+-- (M_CmmKomonsakiInfo), settlement vouchers included: KazeiUriage the taxable sales without their tax (categories 10-16 less
+-- the returns 20-26), KazeiShiire the taxable purchases without their tax (the purchase categories 40-41, 44, 50-51, 54,
+-- 60-61, 64 and their 80%/50% forms, returns 41/51/61 taken off), as UF_ZaiShGetDenpyoShukeiBase totals them.
+CREATE PROCEDURE UP_ZaiShGetKentoShukei
+    @JimushoID nvarchar(20),
+    @NaibuID int
+AS
+SELECT ISNULL(SUM(CASE WHEN B.KazeiKbn BETWEEN 10 AND 16 THEN B.ZeinukiKingaku WHEN B.KazeiKbn BETWEEN 20 AND 26 THEN -B.ZeinukiKingaku ELSE 0 END), 0) AS KazeiUriage,
+       ISNULL(SUM(CASE WHEN B.KazeiKbn % 100 IN (40, 44, 50, 54, 60, 64) THEN B.ZeinukiKingaku
+                       WHEN B.KazeiKbn % 100 IN (41, 51, 61) THEN -B.ZeinukiKingaku ELSE 0 END), 0) AS KazeiShiire
+  FROM UF_ZaiShGetDenpyoShukeiBase(@JimushoID, @NaibuID, NULL,
+           (SELECT CAST(K.FromJigyoNendo AS datetime) FROM M_CmmKomonsakiInfo AS K WHERE K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID),
+           (SELECT CAST(K.ToJigyoNendo AS datetime) FROM M_CmmKomonsakiInfo AS K WHERE K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID),
+           '1', 0, '') AS B
+GO
+
+-- UP_ZaiShGetShohizeiErrCheck: the consumption-tax errors of the live vouchers of the months @fromMonth-@toMonth of the year
+-- @kiKbn (the months of UF_ZaiFwGetTsukiInfo; month 13 the settlement vouchers), one row per voucher side in error, in the
+-- columns of C_ZaiShohizeiErrorListOutputMeisai (the voucher's columns, GyoKbn 1, ShiwakeSerialNumber, the month Tsukisu and
+-- Tsuki, the day Hi, the account codes and names of both sides), ordered by pattern, month, date and entry order. Patterns
+-- (ErrPatternID): 1 a side whose tax category is not one of the client's (M_ZaiKazeiKbn); 2 a side of a category with tax
+-- (not 0 outside the tax, 30-36 exports and non-taxable, 72, 80-82, 99) whose rate (ZeiritsuKbn) has no rate in force on the
+-- voucher date (M_ZaiZeiritsu); a voucher with both errors stands once under each. @ProcessKbn and @IsKazeiKbnHyojunCheck are taken and not used.
+CREATE PROCEDURE UP_ZaiShGetShohizeiErrCheck
+    @JimushoID nvarchar(20),
+    @NaibuID int,
+    @kiKbn int,
+    @fromMonth int,
+    @toMonth int,
+    @ProcessKbn int = 0,
+    @IsKazeiKbnHyojunCheck bit = 0
+AS
+SELECT E.ErrPatternID, 1 AS GyoKbn, D.SerialNumber AS ShiwakeSerialNumber, T.Tsukisu, T.Tsuki AS Tsuki, DAY(D.DenpyoDate) AS Hi,
+       CAST(T.KiKbn AS nvarchar(2)) AS KiKbn,
+       D.JimushoID, D.NaibuID, D.SerialNumber, D.DeleteKbn, D.KessanKbn, D.NaibuTorihikiKbn, D.InputSortNumber, D.DenpyoNumber, D.DenpyoDate,
+       D.KariKamokuNaibuID, D.KariHojoNaibuID, D.KariBumonNaibuID, D.KariKingaku, D.KariHasseigaku, D.KariKariUkeShohizei,
+       D.KariKariBaraiShohizei, D.KariInputKbn, D.KariZeiritsuKbn, D.KariKazeiKbn, D.KariSeikyuKbn,
+       D.KashiKamokuNaibuID, D.KashiHojoNaibuID, D.KashiBumonNaibuID, D.KashiKingaku, D.KashiHasseigaku, D.KashiKariUkeShohizei,
+       D.KashiKariBaraiShohizei, D.KashiInputKbn, D.KashiZeiritsuKbn, D.KashiKazeiKbn, D.KashiSeikyuKbn,
+       D.Kingaku, D.Tekiyo, D.KakuninMarkNaibuID, D.InputStyleKbn, D.ModeKbn, D.RowVersion, D.LastUpdateUserID, D.LastUpdateTime,
+       D.TokureiName, D.IsZeigakuOverWrite, D.IsZeigakuDenpyoOmit,
+       KariK.KamokuCode AS KariKamokuCode, KariK.KamokuName AS KariKamokuName, KariK.HyojiName AS KariHyojiName,
+       KashiK.KamokuCode AS KashiKamokuCode, KashiK.KamokuName AS KashiKamokuName, KashiK.HyojiName AS KashiHyojiName
+  FROM M_ZaiShiwakeDenpyo AS D
+  JOIN UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @kiKbn) AS T
+    ON T.KiKbn = CAST(@kiKbn AS int) AND T.Tsukisu BETWEEN @fromMonth AND @toMonth
+   AND CAST(D.DenpyoDate AS datetime) BETWEEN T.KikanFrom AND T.KikanTo
+   AND ((T.Tsukisu = 13 AND D.KessanKbn = '2') OR (T.Tsukisu <> 13 AND ISNULL(D.KessanKbn, '0') <> '2'))
+  JOIN (SELECT 1 AS ErrPatternID UNION ALL SELECT 2) AS E
+    ON (E.ErrPatternID = 1 AND ((D.KariKazeiKbn IS NOT NULL AND NOT EXISTS (SELECT 1 FROM M_ZaiKazeiKbn AS C WHERE C.JimushoID = @JimushoID AND C.NaibuID = @NaibuID AND C.KazeiKbn = D.KariKazeiKbn))
+                               OR (D.KashiKazeiKbn IS NOT NULL AND NOT EXISTS (SELECT 1 FROM M_ZaiKazeiKbn AS C WHERE C.JimushoID = @JimushoID AND C.NaibuID = @NaibuID AND C.KazeiKbn = D.KashiKazeiKbn))))
+    OR (E.ErrPatternID = 2 AND ((ISNULL(D.KariKazeiKbn, 0) NOT IN (0, 30, 31, 32, 33, 34, 35, 36, 72, 80, 81, 82, 99)
+                    AND NOT EXISTS (SELECT 1 FROM M_ZaiZeiritsu AS Z WHERE Z.JimushoID = @JimushoID AND Z.ZeiritsuKbn = D.KariZeiritsuKbn
+                                       AND CAST(D.DenpyoDate AS datetime) BETWEEN Z.ZeiritsuTekiyoKikanFrom AND Z.ZeiritsuTekiyoKikanTo))
+                               OR (ISNULL(D.KashiKazeiKbn, 0) NOT IN (0, 30, 31, 32, 33, 34, 35, 36, 72, 80, 81, 82, 99)
+                    AND NOT EXISTS (SELECT 1 FROM M_ZaiZeiritsu AS Z WHERE Z.JimushoID = @JimushoID AND Z.ZeiritsuKbn = D.KashiZeiritsuKbn
+                                       AND CAST(D.DenpyoDate AS datetime) BETWEEN Z.ZeiritsuTekiyoKikanFrom AND Z.ZeiritsuTekiyoKikanTo))))
+  LEFT JOIN M_ZaiKanjoKamoku AS KariK ON KariK.JimushoID = D.JimushoID AND KariK.NaibuID = D.NaibuID AND KariK.KamokuNaibuID = D.KariKamokuNaibuID
+  LEFT JOIN M_ZaiKanjoKamoku AS KashiK ON KashiK.JimushoID = D.JimushoID AND KashiK.NaibuID = D.NaibuID AND KashiK.KamokuNaibuID = D.KashiKamokuNaibuID
+ WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0
+ ORDER BY E.ErrPatternID, T.Tsukisu, D.DenpyoDate, D.InputSortNumber
+GO
+
+-- UF_ZaiPjGetYosanInfo: the budgets of each project (department of the client with KyotsuhiBumon 5, as in
+-- UF_ZaiPjGetGokeiZandakaInfo), in the columns of C_ZaiProjectYosan: one row per project and account used for projects
+-- (M_ZaiKanjoKamoku.ProjectShiyoKbn 1, KamokuKbn '0') with its budget of M_ZaiProjectYosan (0 without one, RowVersion and
+-- the last update of the budget row), and, when @GokeiKamokuKbn is 1, per project and total account used for projects
+-- (M_ZaiGokeiKamoku, KamokuKbn '1') with the sum of the budgets of the accounts that total into it, directly or through
+-- total accounts under it.
+CREATE FUNCTION UF_ZaiPjGetYosanInfo (@JimushoID nvarchar(20), @NaibuID int, @GokeiKamokuKbn bit)
+RETURNS TABLE
+AS
+RETURN (
+    WITH GokeiTree (GokeiNaibuID, ChildNaibuID) AS (
+        SELECT G.GokeiNaibuID, G.GokeiNaibuID
+          FROM M_ZaiGokeiKamoku AS G
+         WHERE G.JimushoID = @JimushoID AND G.NaibuID = @NaibuID
+        UNION ALL
+        SELECT T.GokeiNaibuID, C.GokeiNaibuID
+          FROM GokeiTree AS T
+          JOIN M_ZaiGokeiKamoku AS C ON C.JimushoID = @JimushoID AND C.NaibuID = @NaibuID AND C.ShukeisakiNaibuID = T.ChildNaibuID
+                                    AND C.GokeiNaibuID <> C.ShukeisakiNaibuID
+    ),
+    Project (BumonNaibuID, BumonCode, BumonName) AS (
+        SELECT B.BumonNaibuID, B.BumonCode, B.BumonName
+          FROM M_CmmZaiKomonsakiBumonInfo AS B
+         WHERE B.JimushoID = @JimushoID AND B.NaibuID = @NaibuID AND B.KyotsuhiBumon = 5
+    )
+    SELECT @JimushoID AS JimushoID, CAST(@NaibuID AS int) AS NaibuID, P.BumonNaibuID, P.BumonCode, P.BumonName, CAST('0' AS nvarchar(2)) AS KamokuKbn,
+           K.KamokuNaibuID AS GokeiNaibuID, CAST(K.KamokuCode AS nvarchar(20)) AS GokeiCode, K.KamokuCodeChar AS GokeiCodeChar, K.HyojiName,
+           K.YosoKbn, CAST(K.TotalHyoKbn AS int) AS HyoKbn, CAST(K.TotalLevelKbn AS nvarchar(2)) AS LevelKbn, K.TotalSeifuKbn AS SeifuKbn,
+           K.ShukeisakiNaibuID, ISNULL(Y.YosanGaku, 0) AS YosanGaku, Y.RowVersion, Y.LastUpdateUserID, Y.LastUpdateTime
+      FROM Project AS P
+     CROSS JOIN M_ZaiKanjoKamoku AS K
+      LEFT JOIN M_ZaiProjectYosan AS Y ON Y.JimushoID = @JimushoID AND Y.NaibuID = @NaibuID AND Y.BumonNaibuID = P.BumonNaibuID
+                                      AND Y.KamokuNaibuID = K.KamokuNaibuID
+     WHERE K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID AND K.ProjectShiyoKbn = 1
+    UNION ALL
+    SELECT @JimushoID, CAST(@NaibuID AS int), P.BumonNaibuID, P.BumonCode, P.BumonName, CAST('1' AS nvarchar(2)),
+           G.GokeiNaibuID, CAST(G.GokeiCode AS nvarchar(20)), G.GokeiCodeChar, G.HyojiName,
+           G.YosoKbn, G.HyoKbn, G.LevelKbn, G.SeifuKbn,
+           G.ShukeisakiNaibuID, ISNULL(SUM(Y.YosanGaku), 0), CAST(NULL AS varbinary(8)), CAST(NULL AS nvarchar(20)), CAST(NULL AS datetime)
+      FROM Project AS P
+     CROSS JOIN M_ZaiGokeiKamoku AS G
+      LEFT JOIN GokeiTree AS T ON T.GokeiNaibuID = G.GokeiNaibuID
+      LEFT JOIN M_ZaiKanjoKamoku AS K ON K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID AND K.ShukeisakiNaibuID = T.ChildNaibuID
+                                     AND K.ProjectShiyoKbn = 1
+      LEFT JOIN M_ZaiProjectYosan AS Y ON Y.JimushoID = @JimushoID AND Y.NaibuID = @NaibuID AND Y.BumonNaibuID = P.BumonNaibuID
+                                      AND Y.KamokuNaibuID = K.KamokuNaibuID
+     WHERE G.JimushoID = @JimushoID AND G.NaibuID = @NaibuID AND G.ProjectShiyoKbn = 1 AND CAST(@GokeiKamokuKbn AS int) = 1
+     GROUP BY P.BumonNaibuID, P.BumonCode, P.BumonName, G.GokeiNaibuID, G.GokeiCode, G.GokeiCodeChar, G.HyojiName, G.YosoKbn,
+              G.HyoKbn, G.LevelKbn, G.SeifuKbn, G.ShukeisakiNaibuID
+)
+GO
+
+
+-- UF_ZaiFw2GetBumonHaifuCalc: the common-cost allocation of the year KiKbn, in the columns of C_ZaiBumonKyotsuhiHaifu (plus
+-- KamokuKbn '0'): one row per common-cost department (M_CmmZaiKomonsakiBumonInfo.KyotsuhiBumon 1), receiving department and
+-- account of its allocation rates (M_ZaiBumonHaifuritsu: BumonNaibuID the common-cost department, HaihusakiBumonNaibuID the
+-- receiving one, Haifuritsu in %). For each month 1-13: the receiving department's own debit and credit totals of the
+-- account (UF_ZaiFwGetShiwakeTsukiMeisai), its change (HasseiGaku: debit - credit for a debit account, credit - debit for a
+-- credit account) and balance from month 1 (Zandaka, from 0), the allocated part of the common-cost department's change
+-- of the account (HaifuHasseiGaku, the change x Haifuritsu / 100, rounded) and the allocations summed from month 1
+-- (HaifuRuikeiGaku). The ...KessanNashi columns leave out the settlement vouchers; the others hold them when
+-- @KessanShiwake is 'True' or '1'. Allocation bases other than the set rates (M_ZaiHaifuKijun codes 2-8) have no rate
+-- rows here, so they allocate nothing.
+CREATE FUNCTION UF_ZaiFw2GetBumonHaifuCalc (@JimushoID nvarchar(20), @NaibuID int, @KiKbn int, @KessanShiwake nvarchar(10))
+RETURNS TABLE
+AS
+RETURN (
+    SELECT S.KyotsuhiBumonNaibuID, S.BumonNaibuID, S.KamokuNaibuID, B.BumonCode, K.KamokuCode, K.KamokuCodeChar,
+           K.HyojiName AS KamokuHyojiName, K.KariKashiKbn, K.TotalHyoKbn AS HyoKbn, K.TotalLevelKbn AS LevelKbn,
+           K.TotalSeifuKbn AS SeifuKbn, K.ShukeisakiNaibuID, CAST('0' AS nvarchar(2)) AS KamokuKbn,
+           S.KariN1 AS KarikataHasseiGaku1KessanNashi,
+           S.KashiN1 AS KashikataHasseiGaku1KessanNashi,
+           S.Sign * (S.KariN1 - S.KashiN1) AS HasseiGaku1KessanNashi,
+           S.Sign * (S.KariN1 - S.KashiN1) AS Zandaka1KessanNashi,
+           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu / 100, 0) AS HaifuHasseiGaku1KessanNashi,
+           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu / 100, 0) AS HaifuRuikeiGaku1KessanNashi,
+           S.KariN2 AS KarikataHasseiGaku2KessanNashi,
+           S.KashiN2 AS KashikataHasseiGaku2KessanNashi,
+           S.Sign * (S.KariN2 - S.KashiN2) AS HasseiGaku2KessanNashi,
+           S.Sign * (S.KariN1 - S.KashiN1) + S.Sign * (S.KariN2 - S.KashiN2) AS Zandaka2KessanNashi,
+           ROUND(S.Sign * (S.CKariN2 - S.CKashiN2) * S.Ritsu / 100, 0) AS HaifuHasseiGaku2KessanNashi,
+           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN2 - S.CKashiN2) * S.Ritsu / 100, 0) AS HaifuRuikeiGaku2KessanNashi,
+           S.KariN3 AS KarikataHasseiGaku3KessanNashi,
+           S.KashiN3 AS KashikataHasseiGaku3KessanNashi,
+           S.Sign * (S.KariN3 - S.KashiN3) AS HasseiGaku3KessanNashi,
+           S.Sign * (S.KariN1 - S.KashiN1) + S.Sign * (S.KariN2 - S.KashiN2) + S.Sign * (S.KariN3 - S.KashiN3) AS Zandaka3KessanNashi,
+           ROUND(S.Sign * (S.CKariN3 - S.CKashiN3) * S.Ritsu / 100, 0) AS HaifuHasseiGaku3KessanNashi,
+           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN2 - S.CKashiN2) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN3 - S.CKashiN3) * S.Ritsu / 100, 0) AS HaifuRuikeiGaku3KessanNashi,
+           S.KariN4 AS KarikataHasseiGaku4KessanNashi,
+           S.KashiN4 AS KashikataHasseiGaku4KessanNashi,
+           S.Sign * (S.KariN4 - S.KashiN4) AS HasseiGaku4KessanNashi,
+           S.Sign * (S.KariN1 - S.KashiN1) + S.Sign * (S.KariN2 - S.KashiN2) + S.Sign * (S.KariN3 - S.KashiN3) + S.Sign * (S.KariN4 - S.KashiN4) AS Zandaka4KessanNashi,
+           ROUND(S.Sign * (S.CKariN4 - S.CKashiN4) * S.Ritsu / 100, 0) AS HaifuHasseiGaku4KessanNashi,
+           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN2 - S.CKashiN2) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN3 - S.CKashiN3) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN4 - S.CKashiN4) * S.Ritsu / 100, 0) AS HaifuRuikeiGaku4KessanNashi,
+           S.KariN5 AS KarikataHasseiGaku5KessanNashi,
+           S.KashiN5 AS KashikataHasseiGaku5KessanNashi,
+           S.Sign * (S.KariN5 - S.KashiN5) AS HasseiGaku5KessanNashi,
+           S.Sign * (S.KariN1 - S.KashiN1) + S.Sign * (S.KariN2 - S.KashiN2) + S.Sign * (S.KariN3 - S.KashiN3) + S.Sign * (S.KariN4 - S.KashiN4) + S.Sign * (S.KariN5 - S.KashiN5) AS Zandaka5KessanNashi,
+           ROUND(S.Sign * (S.CKariN5 - S.CKashiN5) * S.Ritsu / 100, 0) AS HaifuHasseiGaku5KessanNashi,
+           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN2 - S.CKashiN2) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN3 - S.CKashiN3) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN4 - S.CKashiN4) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN5 - S.CKashiN5) * S.Ritsu / 100, 0) AS HaifuRuikeiGaku5KessanNashi,
+           S.KariN6 AS KarikataHasseiGaku6KessanNashi,
+           S.KashiN6 AS KashikataHasseiGaku6KessanNashi,
+           S.Sign * (S.KariN6 - S.KashiN6) AS HasseiGaku6KessanNashi,
+           S.Sign * (S.KariN1 - S.KashiN1) + S.Sign * (S.KariN2 - S.KashiN2) + S.Sign * (S.KariN3 - S.KashiN3) + S.Sign * (S.KariN4 - S.KashiN4) + S.Sign * (S.KariN5 - S.KashiN5) + S.Sign * (S.KariN6 - S.KashiN6) AS Zandaka6KessanNashi,
+           ROUND(S.Sign * (S.CKariN6 - S.CKashiN6) * S.Ritsu / 100, 0) AS HaifuHasseiGaku6KessanNashi,
+           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN2 - S.CKashiN2) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN3 - S.CKashiN3) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN4 - S.CKashiN4) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN5 - S.CKashiN5) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN6 - S.CKashiN6) * S.Ritsu / 100, 0) AS HaifuRuikeiGaku6KessanNashi,
+           S.KariN7 AS KarikataHasseiGaku7KessanNashi,
+           S.KashiN7 AS KashikataHasseiGaku7KessanNashi,
+           S.Sign * (S.KariN7 - S.KashiN7) AS HasseiGaku7KessanNashi,
+           S.Sign * (S.KariN1 - S.KashiN1) + S.Sign * (S.KariN2 - S.KashiN2) + S.Sign * (S.KariN3 - S.KashiN3) + S.Sign * (S.KariN4 - S.KashiN4) + S.Sign * (S.KariN5 - S.KashiN5) + S.Sign * (S.KariN6 - S.KashiN6) + S.Sign * (S.KariN7 - S.KashiN7) AS Zandaka7KessanNashi,
+           ROUND(S.Sign * (S.CKariN7 - S.CKashiN7) * S.Ritsu / 100, 0) AS HaifuHasseiGaku7KessanNashi,
+           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN2 - S.CKashiN2) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN3 - S.CKashiN3) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN4 - S.CKashiN4) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN5 - S.CKashiN5) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN6 - S.CKashiN6) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN7 - S.CKashiN7) * S.Ritsu / 100, 0) AS HaifuRuikeiGaku7KessanNashi,
+           S.KariN8 AS KarikataHasseiGaku8KessanNashi,
+           S.KashiN8 AS KashikataHasseiGaku8KessanNashi,
+           S.Sign * (S.KariN8 - S.KashiN8) AS HasseiGaku8KessanNashi,
+           S.Sign * (S.KariN1 - S.KashiN1) + S.Sign * (S.KariN2 - S.KashiN2) + S.Sign * (S.KariN3 - S.KashiN3) + S.Sign * (S.KariN4 - S.KashiN4) + S.Sign * (S.KariN5 - S.KashiN5) + S.Sign * (S.KariN6 - S.KashiN6) + S.Sign * (S.KariN7 - S.KashiN7) + S.Sign * (S.KariN8 - S.KashiN8) AS Zandaka8KessanNashi,
+           ROUND(S.Sign * (S.CKariN8 - S.CKashiN8) * S.Ritsu / 100, 0) AS HaifuHasseiGaku8KessanNashi,
+           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN2 - S.CKashiN2) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN3 - S.CKashiN3) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN4 - S.CKashiN4) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN5 - S.CKashiN5) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN6 - S.CKashiN6) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN7 - S.CKashiN7) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN8 - S.CKashiN8) * S.Ritsu / 100, 0) AS HaifuRuikeiGaku8KessanNashi,
+           S.KariN9 AS KarikataHasseiGaku9KessanNashi,
+           S.KashiN9 AS KashikataHasseiGaku9KessanNashi,
+           S.Sign * (S.KariN9 - S.KashiN9) AS HasseiGaku9KessanNashi,
+           S.Sign * (S.KariN1 - S.KashiN1) + S.Sign * (S.KariN2 - S.KashiN2) + S.Sign * (S.KariN3 - S.KashiN3) + S.Sign * (S.KariN4 - S.KashiN4) + S.Sign * (S.KariN5 - S.KashiN5) + S.Sign * (S.KariN6 - S.KashiN6) + S.Sign * (S.KariN7 - S.KashiN7) + S.Sign * (S.KariN8 - S.KashiN8) + S.Sign * (S.KariN9 - S.KashiN9) AS Zandaka9KessanNashi,
+           ROUND(S.Sign * (S.CKariN9 - S.CKashiN9) * S.Ritsu / 100, 0) AS HaifuHasseiGaku9KessanNashi,
+           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN2 - S.CKashiN2) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN3 - S.CKashiN3) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN4 - S.CKashiN4) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN5 - S.CKashiN5) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN6 - S.CKashiN6) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN7 - S.CKashiN7) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN8 - S.CKashiN8) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN9 - S.CKashiN9) * S.Ritsu / 100, 0) AS HaifuRuikeiGaku9KessanNashi,
+           S.KariN10 AS KarikataHasseiGaku10KessanNashi,
+           S.KashiN10 AS KashikataHasseiGaku10KessanNashi,
+           S.Sign * (S.KariN10 - S.KashiN10) AS HasseiGaku10KessanNashi,
+           S.Sign * (S.KariN1 - S.KashiN1) + S.Sign * (S.KariN2 - S.KashiN2) + S.Sign * (S.KariN3 - S.KashiN3) + S.Sign * (S.KariN4 - S.KashiN4) + S.Sign * (S.KariN5 - S.KashiN5) + S.Sign * (S.KariN6 - S.KashiN6) + S.Sign * (S.KariN7 - S.KashiN7) + S.Sign * (S.KariN8 - S.KashiN8) + S.Sign * (S.KariN9 - S.KashiN9) + S.Sign * (S.KariN10 - S.KashiN10) AS Zandaka10KessanNashi,
+           ROUND(S.Sign * (S.CKariN10 - S.CKashiN10) * S.Ritsu / 100, 0) AS HaifuHasseiGaku10KessanNashi,
+           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN2 - S.CKashiN2) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN3 - S.CKashiN3) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN4 - S.CKashiN4) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN5 - S.CKashiN5) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN6 - S.CKashiN6) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN7 - S.CKashiN7) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN8 - S.CKashiN8) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN9 - S.CKashiN9) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN10 - S.CKashiN10) * S.Ritsu / 100, 0) AS HaifuRuikeiGaku10KessanNashi,
+           S.KariN11 AS KarikataHasseiGaku11KessanNashi,
+           S.KashiN11 AS KashikataHasseiGaku11KessanNashi,
+           S.Sign * (S.KariN11 - S.KashiN11) AS HasseiGaku11KessanNashi,
+           S.Sign * (S.KariN1 - S.KashiN1) + S.Sign * (S.KariN2 - S.KashiN2) + S.Sign * (S.KariN3 - S.KashiN3) + S.Sign * (S.KariN4 - S.KashiN4) + S.Sign * (S.KariN5 - S.KashiN5) + S.Sign * (S.KariN6 - S.KashiN6) + S.Sign * (S.KariN7 - S.KashiN7) + S.Sign * (S.KariN8 - S.KashiN8) + S.Sign * (S.KariN9 - S.KashiN9) + S.Sign * (S.KariN10 - S.KashiN10) + S.Sign * (S.KariN11 - S.KashiN11) AS Zandaka11KessanNashi,
+           ROUND(S.Sign * (S.CKariN11 - S.CKashiN11) * S.Ritsu / 100, 0) AS HaifuHasseiGaku11KessanNashi,
+           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN2 - S.CKashiN2) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN3 - S.CKashiN3) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN4 - S.CKashiN4) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN5 - S.CKashiN5) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN6 - S.CKashiN6) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN7 - S.CKashiN7) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN8 - S.CKashiN8) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN9 - S.CKashiN9) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN10 - S.CKashiN10) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN11 - S.CKashiN11) * S.Ritsu / 100, 0) AS HaifuRuikeiGaku11KessanNashi,
+           S.KariN12 AS KarikataHasseiGaku12KessanNashi,
+           S.KashiN12 AS KashikataHasseiGaku12KessanNashi,
+           S.Sign * (S.KariN12 - S.KashiN12) AS HasseiGaku12KessanNashi,
+           S.Sign * (S.KariN1 - S.KashiN1) + S.Sign * (S.KariN2 - S.KashiN2) + S.Sign * (S.KariN3 - S.KashiN3) + S.Sign * (S.KariN4 - S.KashiN4) + S.Sign * (S.KariN5 - S.KashiN5) + S.Sign * (S.KariN6 - S.KashiN6) + S.Sign * (S.KariN7 - S.KashiN7) + S.Sign * (S.KariN8 - S.KashiN8) + S.Sign * (S.KariN9 - S.KashiN9) + S.Sign * (S.KariN10 - S.KashiN10) + S.Sign * (S.KariN11 - S.KashiN11) + S.Sign * (S.KariN12 - S.KashiN12) AS Zandaka12KessanNashi,
+           ROUND(S.Sign * (S.CKariN12 - S.CKashiN12) * S.Ritsu / 100, 0) AS HaifuHasseiGaku12KessanNashi,
+           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN2 - S.CKashiN2) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN3 - S.CKashiN3) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN4 - S.CKashiN4) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN5 - S.CKashiN5) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN6 - S.CKashiN6) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN7 - S.CKashiN7) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN8 - S.CKashiN8) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN9 - S.CKashiN9) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN10 - S.CKashiN10) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN11 - S.CKashiN11) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN12 - S.CKashiN12) * S.Ritsu / 100, 0) AS HaifuRuikeiGaku12KessanNashi,
+           S.KariN13 AS KarikataHasseiGaku13KessanNashi,
+           S.KashiN13 AS KashikataHasseiGaku13KessanNashi,
+           S.Sign * (S.KariN13 - S.KashiN13) AS HasseiGaku13KessanNashi,
+           S.Sign * (S.KariN1 - S.KashiN1) + S.Sign * (S.KariN2 - S.KashiN2) + S.Sign * (S.KariN3 - S.KashiN3) + S.Sign * (S.KariN4 - S.KashiN4) + S.Sign * (S.KariN5 - S.KashiN5) + S.Sign * (S.KariN6 - S.KashiN6) + S.Sign * (S.KariN7 - S.KashiN7) + S.Sign * (S.KariN8 - S.KashiN8) + S.Sign * (S.KariN9 - S.KashiN9) + S.Sign * (S.KariN10 - S.KashiN10) + S.Sign * (S.KariN11 - S.KashiN11) + S.Sign * (S.KariN12 - S.KashiN12) + S.Sign * (S.KariN13 - S.KashiN13) AS Zandaka13KessanNashi,
+           ROUND(S.Sign * (S.CKariN13 - S.CKashiN13) * S.Ritsu / 100, 0) AS HaifuHasseiGaku13KessanNashi,
+           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN2 - S.CKashiN2) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN3 - S.CKashiN3) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN4 - S.CKashiN4) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN5 - S.CKashiN5) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN6 - S.CKashiN6) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN7 - S.CKashiN7) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN8 - S.CKashiN8) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN9 - S.CKashiN9) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN10 - S.CKashiN10) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN11 - S.CKashiN11) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN12 - S.CKashiN12) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariN13 - S.CKashiN13) * S.Ritsu / 100, 0) AS HaifuRuikeiGaku13KessanNashi,
+           S.KariF1 AS KarikataHasseiGaku1,
+           S.KashiF1 AS KashikataHasseiGaku1,
+           S.Sign * (S.KariF1 - S.KashiF1) AS HasseiGaku1,
+           S.Sign * (S.KariF1 - S.KashiF1) AS Zandaka1,
+           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu / 100, 0) AS HaifuHasseiGaku1,
+           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu / 100, 0) AS HaifuRuikeiGaku1,
+           S.KariF2 AS KarikataHasseiGaku2,
+           S.KashiF2 AS KashikataHasseiGaku2,
+           S.Sign * (S.KariF2 - S.KashiF2) AS HasseiGaku2,
+           S.Sign * (S.KariF1 - S.KashiF1) + S.Sign * (S.KariF2 - S.KashiF2) AS Zandaka2,
+           ROUND(S.Sign * (S.CKariF2 - S.CKashiF2) * S.Ritsu / 100, 0) AS HaifuHasseiGaku2,
+           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF2 - S.CKashiF2) * S.Ritsu / 100, 0) AS HaifuRuikeiGaku2,
+           S.KariF3 AS KarikataHasseiGaku3,
+           S.KashiF3 AS KashikataHasseiGaku3,
+           S.Sign * (S.KariF3 - S.KashiF3) AS HasseiGaku3,
+           S.Sign * (S.KariF1 - S.KashiF1) + S.Sign * (S.KariF2 - S.KashiF2) + S.Sign * (S.KariF3 - S.KashiF3) AS Zandaka3,
+           ROUND(S.Sign * (S.CKariF3 - S.CKashiF3) * S.Ritsu / 100, 0) AS HaifuHasseiGaku3,
+           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF2 - S.CKashiF2) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF3 - S.CKashiF3) * S.Ritsu / 100, 0) AS HaifuRuikeiGaku3,
+           S.KariF4 AS KarikataHasseiGaku4,
+           S.KashiF4 AS KashikataHasseiGaku4,
+           S.Sign * (S.KariF4 - S.KashiF4) AS HasseiGaku4,
+           S.Sign * (S.KariF1 - S.KashiF1) + S.Sign * (S.KariF2 - S.KashiF2) + S.Sign * (S.KariF3 - S.KashiF3) + S.Sign * (S.KariF4 - S.KashiF4) AS Zandaka4,
+           ROUND(S.Sign * (S.CKariF4 - S.CKashiF4) * S.Ritsu / 100, 0) AS HaifuHasseiGaku4,
+           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF2 - S.CKashiF2) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF3 - S.CKashiF3) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF4 - S.CKashiF4) * S.Ritsu / 100, 0) AS HaifuRuikeiGaku4,
+           S.KariF5 AS KarikataHasseiGaku5,
+           S.KashiF5 AS KashikataHasseiGaku5,
+           S.Sign * (S.KariF5 - S.KashiF5) AS HasseiGaku5,
+           S.Sign * (S.KariF1 - S.KashiF1) + S.Sign * (S.KariF2 - S.KashiF2) + S.Sign * (S.KariF3 - S.KashiF3) + S.Sign * (S.KariF4 - S.KashiF4) + S.Sign * (S.KariF5 - S.KashiF5) AS Zandaka5,
+           ROUND(S.Sign * (S.CKariF5 - S.CKashiF5) * S.Ritsu / 100, 0) AS HaifuHasseiGaku5,
+           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF2 - S.CKashiF2) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF3 - S.CKashiF3) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF4 - S.CKashiF4) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF5 - S.CKashiF5) * S.Ritsu / 100, 0) AS HaifuRuikeiGaku5,
+           S.KariF6 AS KarikataHasseiGaku6,
+           S.KashiF6 AS KashikataHasseiGaku6,
+           S.Sign * (S.KariF6 - S.KashiF6) AS HasseiGaku6,
+           S.Sign * (S.KariF1 - S.KashiF1) + S.Sign * (S.KariF2 - S.KashiF2) + S.Sign * (S.KariF3 - S.KashiF3) + S.Sign * (S.KariF4 - S.KashiF4) + S.Sign * (S.KariF5 - S.KashiF5) + S.Sign * (S.KariF6 - S.KashiF6) AS Zandaka6,
+           ROUND(S.Sign * (S.CKariF6 - S.CKashiF6) * S.Ritsu / 100, 0) AS HaifuHasseiGaku6,
+           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF2 - S.CKashiF2) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF3 - S.CKashiF3) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF4 - S.CKashiF4) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF5 - S.CKashiF5) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF6 - S.CKashiF6) * S.Ritsu / 100, 0) AS HaifuRuikeiGaku6,
+           S.KariF7 AS KarikataHasseiGaku7,
+           S.KashiF7 AS KashikataHasseiGaku7,
+           S.Sign * (S.KariF7 - S.KashiF7) AS HasseiGaku7,
+           S.Sign * (S.KariF1 - S.KashiF1) + S.Sign * (S.KariF2 - S.KashiF2) + S.Sign * (S.KariF3 - S.KashiF3) + S.Sign * (S.KariF4 - S.KashiF4) + S.Sign * (S.KariF5 - S.KashiF5) + S.Sign * (S.KariF6 - S.KashiF6) + S.Sign * (S.KariF7 - S.KashiF7) AS Zandaka7,
+           ROUND(S.Sign * (S.CKariF7 - S.CKashiF7) * S.Ritsu / 100, 0) AS HaifuHasseiGaku7,
+           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF2 - S.CKashiF2) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF3 - S.CKashiF3) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF4 - S.CKashiF4) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF5 - S.CKashiF5) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF6 - S.CKashiF6) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF7 - S.CKashiF7) * S.Ritsu / 100, 0) AS HaifuRuikeiGaku7,
+           S.KariF8 AS KarikataHasseiGaku8,
+           S.KashiF8 AS KashikataHasseiGaku8,
+           S.Sign * (S.KariF8 - S.KashiF8) AS HasseiGaku8,
+           S.Sign * (S.KariF1 - S.KashiF1) + S.Sign * (S.KariF2 - S.KashiF2) + S.Sign * (S.KariF3 - S.KashiF3) + S.Sign * (S.KariF4 - S.KashiF4) + S.Sign * (S.KariF5 - S.KashiF5) + S.Sign * (S.KariF6 - S.KashiF6) + S.Sign * (S.KariF7 - S.KashiF7) + S.Sign * (S.KariF8 - S.KashiF8) AS Zandaka8,
+           ROUND(S.Sign * (S.CKariF8 - S.CKashiF8) * S.Ritsu / 100, 0) AS HaifuHasseiGaku8,
+           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF2 - S.CKashiF2) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF3 - S.CKashiF3) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF4 - S.CKashiF4) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF5 - S.CKashiF5) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF6 - S.CKashiF6) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF7 - S.CKashiF7) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF8 - S.CKashiF8) * S.Ritsu / 100, 0) AS HaifuRuikeiGaku8,
+           S.KariF9 AS KarikataHasseiGaku9,
+           S.KashiF9 AS KashikataHasseiGaku9,
+           S.Sign * (S.KariF9 - S.KashiF9) AS HasseiGaku9,
+           S.Sign * (S.KariF1 - S.KashiF1) + S.Sign * (S.KariF2 - S.KashiF2) + S.Sign * (S.KariF3 - S.KashiF3) + S.Sign * (S.KariF4 - S.KashiF4) + S.Sign * (S.KariF5 - S.KashiF5) + S.Sign * (S.KariF6 - S.KashiF6) + S.Sign * (S.KariF7 - S.KashiF7) + S.Sign * (S.KariF8 - S.KashiF8) + S.Sign * (S.KariF9 - S.KashiF9) AS Zandaka9,
+           ROUND(S.Sign * (S.CKariF9 - S.CKashiF9) * S.Ritsu / 100, 0) AS HaifuHasseiGaku9,
+           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF2 - S.CKashiF2) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF3 - S.CKashiF3) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF4 - S.CKashiF4) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF5 - S.CKashiF5) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF6 - S.CKashiF6) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF7 - S.CKashiF7) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF8 - S.CKashiF8) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF9 - S.CKashiF9) * S.Ritsu / 100, 0) AS HaifuRuikeiGaku9,
+           S.KariF10 AS KarikataHasseiGaku10,
+           S.KashiF10 AS KashikataHasseiGaku10,
+           S.Sign * (S.KariF10 - S.KashiF10) AS HasseiGaku10,
+           S.Sign * (S.KariF1 - S.KashiF1) + S.Sign * (S.KariF2 - S.KashiF2) + S.Sign * (S.KariF3 - S.KashiF3) + S.Sign * (S.KariF4 - S.KashiF4) + S.Sign * (S.KariF5 - S.KashiF5) + S.Sign * (S.KariF6 - S.KashiF6) + S.Sign * (S.KariF7 - S.KashiF7) + S.Sign * (S.KariF8 - S.KashiF8) + S.Sign * (S.KariF9 - S.KashiF9) + S.Sign * (S.KariF10 - S.KashiF10) AS Zandaka10,
+           ROUND(S.Sign * (S.CKariF10 - S.CKashiF10) * S.Ritsu / 100, 0) AS HaifuHasseiGaku10,
+           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF2 - S.CKashiF2) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF3 - S.CKashiF3) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF4 - S.CKashiF4) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF5 - S.CKashiF5) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF6 - S.CKashiF6) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF7 - S.CKashiF7) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF8 - S.CKashiF8) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF9 - S.CKashiF9) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF10 - S.CKashiF10) * S.Ritsu / 100, 0) AS HaifuRuikeiGaku10,
+           S.KariF11 AS KarikataHasseiGaku11,
+           S.KashiF11 AS KashikataHasseiGaku11,
+           S.Sign * (S.KariF11 - S.KashiF11) AS HasseiGaku11,
+           S.Sign * (S.KariF1 - S.KashiF1) + S.Sign * (S.KariF2 - S.KashiF2) + S.Sign * (S.KariF3 - S.KashiF3) + S.Sign * (S.KariF4 - S.KashiF4) + S.Sign * (S.KariF5 - S.KashiF5) + S.Sign * (S.KariF6 - S.KashiF6) + S.Sign * (S.KariF7 - S.KashiF7) + S.Sign * (S.KariF8 - S.KashiF8) + S.Sign * (S.KariF9 - S.KashiF9) + S.Sign * (S.KariF10 - S.KashiF10) + S.Sign * (S.KariF11 - S.KashiF11) AS Zandaka11,
+           ROUND(S.Sign * (S.CKariF11 - S.CKashiF11) * S.Ritsu / 100, 0) AS HaifuHasseiGaku11,
+           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF2 - S.CKashiF2) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF3 - S.CKashiF3) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF4 - S.CKashiF4) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF5 - S.CKashiF5) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF6 - S.CKashiF6) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF7 - S.CKashiF7) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF8 - S.CKashiF8) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF9 - S.CKashiF9) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF10 - S.CKashiF10) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF11 - S.CKashiF11) * S.Ritsu / 100, 0) AS HaifuRuikeiGaku11,
+           S.KariF12 AS KarikataHasseiGaku12,
+           S.KashiF12 AS KashikataHasseiGaku12,
+           S.Sign * (S.KariF12 - S.KashiF12) AS HasseiGaku12,
+           S.Sign * (S.KariF1 - S.KashiF1) + S.Sign * (S.KariF2 - S.KashiF2) + S.Sign * (S.KariF3 - S.KashiF3) + S.Sign * (S.KariF4 - S.KashiF4) + S.Sign * (S.KariF5 - S.KashiF5) + S.Sign * (S.KariF6 - S.KashiF6) + S.Sign * (S.KariF7 - S.KashiF7) + S.Sign * (S.KariF8 - S.KashiF8) + S.Sign * (S.KariF9 - S.KashiF9) + S.Sign * (S.KariF10 - S.KashiF10) + S.Sign * (S.KariF11 - S.KashiF11) + S.Sign * (S.KariF12 - S.KashiF12) AS Zandaka12,
+           ROUND(S.Sign * (S.CKariF12 - S.CKashiF12) * S.Ritsu / 100, 0) AS HaifuHasseiGaku12,
+           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF2 - S.CKashiF2) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF3 - S.CKashiF3) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF4 - S.CKashiF4) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF5 - S.CKashiF5) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF6 - S.CKashiF6) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF7 - S.CKashiF7) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF8 - S.CKashiF8) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF9 - S.CKashiF9) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF10 - S.CKashiF10) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF11 - S.CKashiF11) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF12 - S.CKashiF12) * S.Ritsu / 100, 0) AS HaifuRuikeiGaku12,
+           S.KariF13 AS KarikataHasseiGaku13,
+           S.KashiF13 AS KashikataHasseiGaku13,
+           S.Sign * (S.KariF13 - S.KashiF13) AS HasseiGaku13,
+           S.Sign * (S.KariF1 - S.KashiF1) + S.Sign * (S.KariF2 - S.KashiF2) + S.Sign * (S.KariF3 - S.KashiF3) + S.Sign * (S.KariF4 - S.KashiF4) + S.Sign * (S.KariF5 - S.KashiF5) + S.Sign * (S.KariF6 - S.KashiF6) + S.Sign * (S.KariF7 - S.KashiF7) + S.Sign * (S.KariF8 - S.KashiF8) + S.Sign * (S.KariF9 - S.KashiF9) + S.Sign * (S.KariF10 - S.KashiF10) + S.Sign * (S.KariF11 - S.KashiF11) + S.Sign * (S.KariF12 - S.KashiF12) + S.Sign * (S.KariF13 - S.KashiF13) AS Zandaka13,
+           ROUND(S.Sign * (S.CKariF13 - S.CKashiF13) * S.Ritsu / 100, 0) AS HaifuHasseiGaku13,
+           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF2 - S.CKashiF2) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF3 - S.CKashiF3) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF4 - S.CKashiF4) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF5 - S.CKashiF5) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF6 - S.CKashiF6) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF7 - S.CKashiF7) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF8 - S.CKashiF8) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF9 - S.CKashiF9) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF10 - S.CKashiF10) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF11 - S.CKashiF11) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF12 - S.CKashiF12) * S.Ritsu / 100, 0) + ROUND(S.Sign * (S.CKariF13 - S.CKashiF13) * S.Ritsu / 100, 0) AS HaifuRuikeiGaku13
+      FROM (SELECT P.KyotsuhiBumonNaibuID, P.BumonNaibuID, P.KamokuNaibuID, P.Ritsu, P.Sign,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 1 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN1,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 1 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN1,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 1 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF1,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 1 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF1,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 1 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS CKariN1,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 1 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS CKashiN1,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 1 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS CKariF1,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 1 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS CKashiF1,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 2 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN2,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 2 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN2,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 2 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF2,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 2 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF2,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 2 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS CKariN2,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 2 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS CKashiN2,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 2 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS CKariF2,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 2 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS CKashiF2,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 3 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN3,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 3 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN3,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 3 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF3,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 3 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF3,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 3 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS CKariN3,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 3 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS CKashiN3,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 3 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS CKariF3,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 3 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS CKashiF3,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 4 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN4,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 4 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN4,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 4 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF4,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 4 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF4,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 4 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS CKariN4,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 4 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS CKashiN4,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 4 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS CKariF4,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 4 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS CKashiF4,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 5 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN5,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 5 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN5,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 5 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF5,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 5 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF5,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 5 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS CKariN5,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 5 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS CKashiN5,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 5 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS CKariF5,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 5 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS CKashiF5,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 6 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN6,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 6 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN6,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 6 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF6,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 6 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF6,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 6 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS CKariN6,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 6 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS CKashiN6,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 6 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS CKariF6,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 6 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS CKashiF6,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 7 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN7,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 7 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN7,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 7 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF7,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 7 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF7,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 7 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS CKariN7,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 7 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS CKashiN7,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 7 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS CKariF7,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 7 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS CKashiF7,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 8 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN8,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 8 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN8,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 8 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF8,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 8 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF8,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 8 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS CKariN8,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 8 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS CKashiN8,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 8 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS CKariF8,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 8 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS CKashiF8,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 9 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN9,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 9 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN9,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 9 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF9,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 9 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF9,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 9 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS CKariN9,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 9 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS CKashiN9,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 9 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS CKariF9,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 9 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS CKashiF9,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 10 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN10,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 10 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN10,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 10 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF10,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 10 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF10,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 10 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS CKariN10,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 10 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS CKashiN10,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 10 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS CKariF10,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 10 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS CKashiF10,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 11 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN11,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 11 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN11,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 11 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF11,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 11 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF11,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 11 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS CKariN11,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 11 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS CKashiN11,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 11 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS CKariF11,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 11 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS CKashiF11,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 12 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN12,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 12 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN12,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 12 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF12,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 12 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF12,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 12 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS CKariN12,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 12 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS CKashiN12,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 12 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS CKariF12,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 12 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS CKashiF12,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 13 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN13,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 13 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN13,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 13 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF13,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 13 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF13,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 13 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS CKariN13,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 13 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS CKashiN13,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 13 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS CKariF13,
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 13 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS CKashiF13
+              FROM (SELECT R.BumonNaibuID AS KyotsuhiBumonNaibuID, R.HaihusakiBumonNaibuID AS BumonNaibuID, R.KamokuNaibuID,
+                           ISNULL(R.Haifuritsu, 0) AS Ritsu, CASE WHEN K0.KariKashiKbn = '1' THEN -1 ELSE 1 END AS Sign
+                      FROM M_ZaiBumonHaifuritsu AS R
+                      JOIN M_CmmZaiKomonsakiBumonInfo AS KB ON KB.JimushoID = R.JimushoID AND KB.NaibuID = R.NaibuID
+                                                           AND KB.BumonNaibuID = R.BumonNaibuID AND KB.KyotsuhiBumon = 1
+                      JOIN M_ZaiKanjoKamoku AS K0 ON K0.JimushoID = R.JimushoID AND K0.NaibuID = R.NaibuID AND K0.KamokuNaibuID = R.KamokuNaibuID
+                     WHERE R.JimushoID = @JimushoID AND R.NaibuID = @NaibuID) AS P
+              LEFT JOIN UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, @KiKbn) AS L
+                ON L.KamokuNaibuID = P.KamokuNaibuID AND (L.BumonNaibuID = P.BumonNaibuID OR L.BumonNaibuID = P.KyotsuhiBumonNaibuID)
+             GROUP BY P.KyotsuhiBumonNaibuID, P.BumonNaibuID, P.KamokuNaibuID, P.Ritsu, P.Sign) AS S
+      JOIN M_CmmZaiKomonsakiBumonInfo AS B ON B.JimushoID = @JimushoID AND B.NaibuID = @NaibuID AND B.BumonNaibuID = S.BumonNaibuID
+      JOIN M_ZaiKanjoKamoku AS K ON K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID AND K.KamokuNaibuID = S.KamokuNaibuID
+)
+GO
+
+-- UF_ZaiPjGetGokeiHaifugakuInfo: the indirect costs allocated to the projects in the year KiKbn, in the columns of
+-- C_ZaiProjectGokeiHaifuHassei: one row per indirect-cost department (M_CmmZaiKomonsakiBumonInfo.KyotsuhiBumon 6, its code
+-- within @FromKansetsuhiCode-@ToKansetsuhiCode, '' leaving a side open), project with allocation rates from it
+-- (M_ZaiProjectHaifuRitsu of the year) and account used for projects (M_ZaiKanjoKamoku.ProjectShiyoKbn 1, KamokuKbn '0'),
+-- and, when @GokeiKamokuKbn is 1, per total account used for projects (KamokuKbn '1', summing the accounts that total into
+-- it as UF_ZaiPjGetGokeiZandakaInfo does). HaifuHasseiGaku of a month is the change of the account in the indirect-cost
+-- department that month (UF_ZaiFwGetShiwakeTsukiMeisai: debit - credit for a debit account, credit - debit for a credit
+-- account) x the month's rate / 100, rounded: HaifuRitsu with the settlement vouchers when @KessanShiwake is 1, else
+-- HaifuRitsuKessanNashi without them; HaifuRuikeiGaku sums them from month 1, HaifuKishuZandaka is 0.
+CREATE FUNCTION UF_ZaiPjGetGokeiHaifugakuInfo (@JimushoID nvarchar(20), @NaibuID int, @KiKbn int, @GokeiKamokuKbn bit,
+    @KessanShiwake bit, @FromKansetsuhiCode nvarchar(20), @ToKansetsuhiCode nvarchar(20))
+RETURNS TABLE
+AS
+RETURN (
+    WITH GokeiTree (GokeiNaibuID, ChildNaibuID) AS (
+        SELECT G.GokeiNaibuID, G.GokeiNaibuID
+          FROM M_ZaiGokeiKamoku AS G
+         WHERE G.JimushoID = @JimushoID AND G.NaibuID = @NaibuID
+        UNION ALL
+        SELECT T.GokeiNaibuID, C.GokeiNaibuID
+          FROM GokeiTree AS T
+          JOIN M_ZaiGokeiKamoku AS C ON C.JimushoID = @JimushoID AND C.NaibuID = @NaibuID AND C.ShukeisakiNaibuID = T.ChildNaibuID
+                                    AND C.GokeiNaibuID <> C.ShukeisakiNaibuID
+    ),
+    Pair (KansetsuhiNaibuID, KansetsuhiCode, KansetsuhiName, BumonNaibuID, BumonCode, BumonName) AS (
+        SELECT DISTINCT KB.BumonNaibuID, KB.BumonCode, KB.BumonName, PB.BumonNaibuID, PB.BumonCode, PB.BumonName
+          FROM M_ZaiProjectHaifuRitsu AS R
+          JOIN M_CmmZaiKomonsakiBumonInfo AS KB ON KB.JimushoID = R.JimushoID AND KB.NaibuID = R.NaibuID
+                                               AND KB.BumonNaibuID = R.KansetsuhiNaibuID AND KB.KyotsuhiBumon = 6
+          JOIN M_CmmZaiKomonsakiBumonInfo AS PB ON PB.JimushoID = R.JimushoID AND PB.NaibuID = R.NaibuID AND PB.BumonNaibuID = R.BumonNaibuID
+         WHERE R.JimushoID = @JimushoID AND R.NaibuID = @NaibuID AND R.KiKbn = CAST(@KiKbn AS int)
+           AND (@FromKansetsuhiCode = '' OR @FromKansetsuhiCode <= KB.BumonCode) AND (@ToKansetsuhiCode = '' OR KB.BumonCode <= @ToKansetsuhiCode)
+    ),
+    Cost (KansetsuhiNaibuID, KamokuNaibuID, Tsukisu, Net) AS (
+        SELECT L.BumonNaibuID, L.KamokuNaibuID, L.Tsukisu, SUM(CASE WHEN K.KariKashiKbn = '1' THEN L.Kashi - L.Kari ELSE L.Kari - L.Kashi END)
+          FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, @KiKbn) AS L
+          JOIN M_ZaiKanjoKamoku AS K ON K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID AND K.KamokuNaibuID = L.KamokuNaibuID
+         WHERE CAST(@KessanShiwake AS int) = 1 OR L.KessanNashi = 1
+         GROUP BY L.BumonNaibuID, L.KamokuNaibuID, L.Tsukisu
+    ),
+    Kamoku (KansetsuhiNaibuID, BumonNaibuID, KamokuNaibuID, ShukeisakiNaibuID, H1, H2, H3, H4, H5, H6, H7, H8, H9, H10, H11, H12, H13) AS (
+        SELECT P.KansetsuhiNaibuID, P.BumonNaibuID, K.KamokuNaibuID, K.ShukeisakiNaibuID,
+                   ISNULL(SUM(CASE WHEN C.Tsukisu = 1 THEN ROUND(C.Net * CASE WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END / 100, 0) END), 0) AS H1,
+                   ISNULL(SUM(CASE WHEN C.Tsukisu = 2 THEN ROUND(C.Net * CASE WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END / 100, 0) END), 0) AS H2,
+                   ISNULL(SUM(CASE WHEN C.Tsukisu = 3 THEN ROUND(C.Net * CASE WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END / 100, 0) END), 0) AS H3,
+                   ISNULL(SUM(CASE WHEN C.Tsukisu = 4 THEN ROUND(C.Net * CASE WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END / 100, 0) END), 0) AS H4,
+                   ISNULL(SUM(CASE WHEN C.Tsukisu = 5 THEN ROUND(C.Net * CASE WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END / 100, 0) END), 0) AS H5,
+                   ISNULL(SUM(CASE WHEN C.Tsukisu = 6 THEN ROUND(C.Net * CASE WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END / 100, 0) END), 0) AS H6,
+                   ISNULL(SUM(CASE WHEN C.Tsukisu = 7 THEN ROUND(C.Net * CASE WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END / 100, 0) END), 0) AS H7,
+                   ISNULL(SUM(CASE WHEN C.Tsukisu = 8 THEN ROUND(C.Net * CASE WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END / 100, 0) END), 0) AS H8,
+                   ISNULL(SUM(CASE WHEN C.Tsukisu = 9 THEN ROUND(C.Net * CASE WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END / 100, 0) END), 0) AS H9,
+                   ISNULL(SUM(CASE WHEN C.Tsukisu = 10 THEN ROUND(C.Net * CASE WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END / 100, 0) END), 0) AS H10,
+                   ISNULL(SUM(CASE WHEN C.Tsukisu = 11 THEN ROUND(C.Net * CASE WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END / 100, 0) END), 0) AS H11,
+                   ISNULL(SUM(CASE WHEN C.Tsukisu = 12 THEN ROUND(C.Net * CASE WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END / 100, 0) END), 0) AS H12,
+                   ISNULL(SUM(CASE WHEN C.Tsukisu = 13 THEN ROUND(C.Net * CASE WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END / 100, 0) END), 0) AS H13
+          FROM Pair AS P
+         CROSS JOIN M_ZaiKanjoKamoku AS K
+          LEFT JOIN Cost AS C ON C.KansetsuhiNaibuID = P.KansetsuhiNaibuID AND C.KamokuNaibuID = K.KamokuNaibuID
+          LEFT JOIN M_ZaiProjectHaifuRitsu AS R ON R.JimushoID = @JimushoID AND R.NaibuID = @NaibuID AND R.KiKbn = CAST(@KiKbn AS int)
+                                               AND R.KansetsuhiNaibuID = P.KansetsuhiNaibuID AND R.BumonNaibuID = P.BumonNaibuID
+                                               AND R.Tsukisu = C.Tsukisu
+         WHERE K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID AND K.ProjectShiyoKbn = 1
+         GROUP BY P.KansetsuhiNaibuID, P.BumonNaibuID, K.KamokuNaibuID, K.ShukeisakiNaibuID
+    )
+    SELECT P.KansetsuhiNaibuID, P.KansetsuhiCode, P.KansetsuhiName, P.BumonNaibuID, P.BumonCode, P.BumonName, A.KamokuKbn,
+           A.GokeiNaibuID, A.GokeiCode, A.GokeiCodeChar, A.GokeiHyojiName, A.YosoKbn, A.KariKashiKbn, A.HyoKbn, A.LevelKbn, A.SeifuKbn,
+           A.ShukeisakiNaibuID, CAST(CAST(@KiKbn AS int) AS nvarchar(2)) AS KiKbn, 0 AS HaifuKishuZandaka,
+           A.H1 AS HaifuHasseiGaku1,
+           A.H1 AS HaifuRuikeiGaku1,
+           A.H2 AS HaifuHasseiGaku2,
+           A.H1 + A.H2 AS HaifuRuikeiGaku2,
+           A.H3 AS HaifuHasseiGaku3,
+           A.H1 + A.H2 + A.H3 AS HaifuRuikeiGaku3,
+           A.H4 AS HaifuHasseiGaku4,
+           A.H1 + A.H2 + A.H3 + A.H4 AS HaifuRuikeiGaku4,
+           A.H5 AS HaifuHasseiGaku5,
+           A.H1 + A.H2 + A.H3 + A.H4 + A.H5 AS HaifuRuikeiGaku5,
+           A.H6 AS HaifuHasseiGaku6,
+           A.H1 + A.H2 + A.H3 + A.H4 + A.H5 + A.H6 AS HaifuRuikeiGaku6,
+           A.H7 AS HaifuHasseiGaku7,
+           A.H1 + A.H2 + A.H3 + A.H4 + A.H5 + A.H6 + A.H7 AS HaifuRuikeiGaku7,
+           A.H8 AS HaifuHasseiGaku8,
+           A.H1 + A.H2 + A.H3 + A.H4 + A.H5 + A.H6 + A.H7 + A.H8 AS HaifuRuikeiGaku8,
+           A.H9 AS HaifuHasseiGaku9,
+           A.H1 + A.H2 + A.H3 + A.H4 + A.H5 + A.H6 + A.H7 + A.H8 + A.H9 AS HaifuRuikeiGaku9,
+           A.H10 AS HaifuHasseiGaku10,
+           A.H1 + A.H2 + A.H3 + A.H4 + A.H5 + A.H6 + A.H7 + A.H8 + A.H9 + A.H10 AS HaifuRuikeiGaku10,
+           A.H11 AS HaifuHasseiGaku11,
+           A.H1 + A.H2 + A.H3 + A.H4 + A.H5 + A.H6 + A.H7 + A.H8 + A.H9 + A.H10 + A.H11 AS HaifuRuikeiGaku11,
+           A.H12 AS HaifuHasseiGaku12,
+           A.H1 + A.H2 + A.H3 + A.H4 + A.H5 + A.H6 + A.H7 + A.H8 + A.H9 + A.H10 + A.H11 + A.H12 AS HaifuRuikeiGaku12,
+           A.H13 AS HaifuHasseiGaku13,
+           A.H1 + A.H2 + A.H3 + A.H4 + A.H5 + A.H6 + A.H7 + A.H8 + A.H9 + A.H10 + A.H11 + A.H12 + A.H13 AS HaifuRuikeiGaku13
+      FROM (SELECT A0.KansetsuhiNaibuID, A0.BumonNaibuID, CAST('0' AS nvarchar(2)) AS KamokuKbn, K.KamokuNaibuID AS GokeiNaibuID,
+                   K.KamokuCode AS GokeiCode, K.KamokuCodeChar AS GokeiCodeChar, K.HyojiName AS GokeiHyojiName, K.YosoKbn, K.KariKashiKbn,
+                   K.TotalHyoKbn AS HyoKbn, K.TotalLevelKbn AS LevelKbn, K.TotalSeifuKbn AS SeifuKbn, K.ShukeisakiNaibuID, A0.H1, A0.H2, A0.H3, A0.H4, A0.H5, A0.H6, A0.H7, A0.H8, A0.H9, A0.H10, A0.H11, A0.H12, A0.H13
+              FROM Kamoku AS A0
+              JOIN M_ZaiKanjoKamoku AS K ON K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID AND K.KamokuNaibuID = A0.KamokuNaibuID
+            UNION ALL
+            SELECT P0.KansetsuhiNaibuID, P0.BumonNaibuID, CAST('1' AS nvarchar(2)), G.GokeiNaibuID, G.GokeiCode, G.GokeiCodeChar, G.HyojiName,
+                   G.YosoKbn, G.KariKashiKbn, G.HyoKbn, G.LevelKbn, G.SeifuKbn, G.ShukeisakiNaibuID, ISNULL(SUM(A0.H1), 0), ISNULL(SUM(A0.H2), 0), ISNULL(SUM(A0.H3), 0), ISNULL(SUM(A0.H4), 0), ISNULL(SUM(A0.H5), 0), ISNULL(SUM(A0.H6), 0), ISNULL(SUM(A0.H7), 0), ISNULL(SUM(A0.H8), 0), ISNULL(SUM(A0.H9), 0), ISNULL(SUM(A0.H10), 0), ISNULL(SUM(A0.H11), 0), ISNULL(SUM(A0.H12), 0), ISNULL(SUM(A0.H13), 0)
+              FROM Pair AS P0
+             CROSS JOIN M_ZaiGokeiKamoku AS G
+              LEFT JOIN GokeiTree AS T ON T.GokeiNaibuID = G.GokeiNaibuID
+              LEFT JOIN Kamoku AS A0 ON A0.KansetsuhiNaibuID = P0.KansetsuhiNaibuID AND A0.BumonNaibuID = P0.BumonNaibuID
+                                    AND A0.ShukeisakiNaibuID = T.ChildNaibuID
+             WHERE G.JimushoID = @JimushoID AND G.NaibuID = @NaibuID AND G.ProjectShiyoKbn = 1 AND CAST(@GokeiKamokuKbn AS int) = 1
+             GROUP BY P0.KansetsuhiNaibuID, P0.BumonNaibuID, G.GokeiNaibuID, G.GokeiCode, G.GokeiCodeChar, G.HyojiName, G.YosoKbn,
+                   G.KariKashiKbn, G.HyoKbn, G.LevelKbn, G.SeifuKbn, G.ShukeisakiNaibuID) AS A
+      JOIN Pair AS P ON P.KansetsuhiNaibuID = A.KansetsuhiNaibuID AND P.BumonNaibuID = A.BumonNaibuID
+)
+GO
+
+
+-- UF_ZaiPjGetYosoZandakaData: the balances of each project (department with KyotsuhiBumon 5) by cost element, one row per
+-- project and month 1-13 of the year KiKbn, in the columns of C_ZaiProjectYosoZandaka. An account belongs to the element
+-- whose YosoKbn (M_ZaiYosoShikibetsu, KamokuKbn '1', YosoShikibetsuID MiseiKojiUkeireKin, Zairyohi, Romuhi, Gaichuhi,
+-- Keihi, Keihi1-Keihi8) its own YosoKbn starts with (the longest such). Per element: the project's change of the month
+-- (HasseiGaku: its journal lines, UF_ZaiFwGetShiwakeTsukiMeisai, debit - credit for a debit account, credit - debit for a
+-- credit account; settlement vouchers only when @KessanShiwake is 1), the balance before the month (ZengetsuZandaka, from
+-- 0) and after it (Zandaka); the same for the allocated amounts of M_ZaiProjectHaifuHassei when @HaifuFlg is 1
+-- (Haifu...); the project's budget of the element's accounts (JikkoYosangaku, M_ZaiProjectYosan). The parent department
+-- (ParentBumon..., ParentBumonSortKbn '0', '1' without one); KanseiTsukisu the month of the year holding the project's
+-- completion date (M_ZaiProjectInfo.KanseiDate; the settlement month 13 when KanseiDateKessanKbn), else 0; KanseiKbn 1 from
+-- that month on. Projects completed before the year are left out unless @ZenkiKanryoFlg is 1. @KeihiMeisaiFlg is taken
+-- and not used.
+CREATE FUNCTION UF_ZaiPjGetYosoZandakaData (@JimushoID nvarchar(20), @NaibuID int, @KiKbn int, @KessanShiwake bit, @HaifuFlg bit,
+    @KeihiMeisaiFlg bit, @ZenkiKanryoFlg bit)
+RETURNS TABLE
+AS
+RETURN (
+    WITH Kamoku (KamokuNaibuID, KariKashiKbn, Elem) AS (
+        SELECT K.KamokuNaibuID, K.KariKashiKbn,
+               (SELECT TOP 1 E.YosoShikibetsuID
+                  FROM M_ZaiYosoShikibetsu AS E
+                 WHERE E.JimushoID = @JimushoID AND E.KamokuKbn = '1' AND E.YosoKbn <> '' AND K.YosoKbn LIKE E.YosoKbn + '%'
+                   AND E.YosoShikibetsuID IN ('MiseiKojiUkeireKin', 'Zairyohi', 'Romuhi', 'Gaichuhi', 'Keihi', 'Keihi1', 'Keihi2', 'Keihi3', 'Keihi4', 'Keihi5', 'Keihi6', 'Keihi7', 'Keihi8')
+                 ORDER BY LEN(E.YosoKbn) DESC)
+          FROM M_ZaiKanjoKamoku AS K
+         WHERE K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID
+    ),
+    Line (BumonNaibuID, Elem, Tsukisu, Net, Haifu) AS (
+        SELECT L.BumonNaibuID, K.Elem, L.Tsukisu, CASE WHEN K.KariKashiKbn = '1' THEN L.Kashi - L.Kari ELSE L.Kari - L.Kashi END, 0
+          FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, @KiKbn) AS L
+          JOIN Kamoku AS K ON K.KamokuNaibuID = L.KamokuNaibuID
+         WHERE K.Elem IS NOT NULL AND (CAST(@KessanShiwake AS int) = 1 OR L.KessanNashi = 1)
+        UNION ALL
+        SELECT H.BumonNaibuID, K.Elem, H.Tsukisu, 0, ISNULL(H.HaifuHasseiGaku, 0)
+          FROM M_ZaiProjectHaifuHassei AS H
+          JOIN Kamoku AS K ON K.KamokuNaibuID = H.KamokuNaibuID
+         WHERE H.JimushoID = @JimushoID AND H.NaibuID = @NaibuID AND H.KiKbn = CAST(@KiKbn AS int) AND K.Elem IS NOT NULL
+           AND CAST(@HaifuFlg AS int) = 1
+    )
+    SELECT P.BumonNaibuID, P.BumonCode, P.BumonName, P.ParentBumonNaibuID, PP.BumonCode AS ParentBumonCode, PP.BumonName AS ParentBumonName,
+           CASE WHEN PP.BumonNaibuID IS NULL THEN '1' ELSE '0' END AS ParentBumonSortKbn, M.Tsukisu,
+           ISNULL(KT.Tsukisu, 0) AS KanseiTsukisu, CASE WHEN KT.Tsukisu IS NOT NULL AND M.Tsukisu >= KT.Tsukisu THEN 1 ELSE 0 END AS KanseiKbn,
+           ISNULL(SUM(CASE WHEN L.Elem = 'MiseiKojiUkeireKin' AND L.Tsukisu < M.Tsukisu THEN L.Net END), 0) AS MiseiKojiUkeireKinZengetsuZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'MiseiKojiUkeireKin' AND L.Tsukisu = M.Tsukisu THEN L.Net END), 0) AS MiseiKojiUkeireKinHasseiGaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'MiseiKojiUkeireKin' THEN L.Net END), 0) AS MiseiKojiUkeireKinZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Zairyohi' AND L.Tsukisu < M.Tsukisu THEN L.Net END), 0) AS ZairyohiZengetsuZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Zairyohi' AND L.Tsukisu = M.Tsukisu THEN L.Net END), 0) AS ZairyohiHasseiGaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Zairyohi' THEN L.Net END), 0) AS ZairyohiZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Zairyohi' AND L.Tsukisu < M.Tsukisu THEN L.Haifu END), 0) AS ZairyohiHaifuZengetsuZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Zairyohi' AND L.Tsukisu = M.Tsukisu THEN L.Haifu END), 0) AS ZairyohiHaifuHasseiGaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Zairyohi' THEN L.Haifu END), 0) AS ZairyohiHaifuZandaka,
+           ISNULL((SELECT SUM(Y.YosanGaku) FROM M_ZaiProjectYosan AS Y JOIN Kamoku AS KY ON KY.KamokuNaibuID = Y.KamokuNaibuID AND KY.Elem = 'Zairyohi' WHERE Y.JimushoID = @JimushoID AND Y.NaibuID = @NaibuID AND Y.BumonNaibuID = P.BumonNaibuID), 0) AS ZairyohiJikkoYosangaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Romuhi' AND L.Tsukisu < M.Tsukisu THEN L.Net END), 0) AS RomuhiZengetsuZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Romuhi' AND L.Tsukisu = M.Tsukisu THEN L.Net END), 0) AS RomuhiHasseiGaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Romuhi' THEN L.Net END), 0) AS RomuhiZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Romuhi' AND L.Tsukisu < M.Tsukisu THEN L.Haifu END), 0) AS RomuhiHaifuZengetsuZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Romuhi' AND L.Tsukisu = M.Tsukisu THEN L.Haifu END), 0) AS RomuhiHaifuHasseiGaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Romuhi' THEN L.Haifu END), 0) AS RomuhiHaifuZandaka,
+           ISNULL((SELECT SUM(Y.YosanGaku) FROM M_ZaiProjectYosan AS Y JOIN Kamoku AS KY ON KY.KamokuNaibuID = Y.KamokuNaibuID AND KY.Elem = 'Romuhi' WHERE Y.JimushoID = @JimushoID AND Y.NaibuID = @NaibuID AND Y.BumonNaibuID = P.BumonNaibuID), 0) AS RomuhiJikkoYosangaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Gaichuhi' AND L.Tsukisu < M.Tsukisu THEN L.Net END), 0) AS GaichuhiZengetsuZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Gaichuhi' AND L.Tsukisu = M.Tsukisu THEN L.Net END), 0) AS GaichuhiHasseiGaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Gaichuhi' THEN L.Net END), 0) AS GaichuhiZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Gaichuhi' AND L.Tsukisu < M.Tsukisu THEN L.Haifu END), 0) AS GaichuhiHaifuZengetsuZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Gaichuhi' AND L.Tsukisu = M.Tsukisu THEN L.Haifu END), 0) AS GaichuhiHaifuHasseiGaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Gaichuhi' THEN L.Haifu END), 0) AS GaichuhiHaifuZandaka,
+           ISNULL((SELECT SUM(Y.YosanGaku) FROM M_ZaiProjectYosan AS Y JOIN Kamoku AS KY ON KY.KamokuNaibuID = Y.KamokuNaibuID AND KY.Elem = 'Gaichuhi' WHERE Y.JimushoID = @JimushoID AND Y.NaibuID = @NaibuID AND Y.BumonNaibuID = P.BumonNaibuID), 0) AS GaichuhiJikkoYosangaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi' AND L.Tsukisu < M.Tsukisu THEN L.Net END), 0) AS KeihiZengetsuZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi' AND L.Tsukisu = M.Tsukisu THEN L.Net END), 0) AS KeihiHasseiGaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi' THEN L.Net END), 0) AS KeihiZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi' AND L.Tsukisu < M.Tsukisu THEN L.Haifu END), 0) AS KeihiHaifuZengetsuZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi' AND L.Tsukisu = M.Tsukisu THEN L.Haifu END), 0) AS KeihiHaifuHasseiGaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi' THEN L.Haifu END), 0) AS KeihiHaifuZandaka,
+           ISNULL((SELECT SUM(Y.YosanGaku) FROM M_ZaiProjectYosan AS Y JOIN Kamoku AS KY ON KY.KamokuNaibuID = Y.KamokuNaibuID AND KY.Elem = 'Keihi' WHERE Y.JimushoID = @JimushoID AND Y.NaibuID = @NaibuID AND Y.BumonNaibuID = P.BumonNaibuID), 0) AS KeihiJikkoYosangaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi1' AND L.Tsukisu < M.Tsukisu THEN L.Net END), 0) AS Keihi1ZengetsuZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi1' AND L.Tsukisu = M.Tsukisu THEN L.Net END), 0) AS Keihi1HasseiGaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi1' THEN L.Net END), 0) AS Keihi1Zandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi1' AND L.Tsukisu < M.Tsukisu THEN L.Haifu END), 0) AS Keihi1HaifuZengetsuZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi1' AND L.Tsukisu = M.Tsukisu THEN L.Haifu END), 0) AS Keihi1HaifuHasseiGaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi1' THEN L.Haifu END), 0) AS Keihi1HaifuZandaka,
+           ISNULL((SELECT SUM(Y.YosanGaku) FROM M_ZaiProjectYosan AS Y JOIN Kamoku AS KY ON KY.KamokuNaibuID = Y.KamokuNaibuID AND KY.Elem = 'Keihi1' WHERE Y.JimushoID = @JimushoID AND Y.NaibuID = @NaibuID AND Y.BumonNaibuID = P.BumonNaibuID), 0) AS Keihi1JikkoYosangaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi2' AND L.Tsukisu < M.Tsukisu THEN L.Net END), 0) AS Keihi2ZengetsuZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi2' AND L.Tsukisu = M.Tsukisu THEN L.Net END), 0) AS Keihi2HasseiGaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi2' THEN L.Net END), 0) AS Keihi2Zandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi2' AND L.Tsukisu < M.Tsukisu THEN L.Haifu END), 0) AS Keihi2HaifuZengetsuZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi2' AND L.Tsukisu = M.Tsukisu THEN L.Haifu END), 0) AS Keihi2HaifuHasseiGaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi2' THEN L.Haifu END), 0) AS Keihi2HaifuZandaka,
+           ISNULL((SELECT SUM(Y.YosanGaku) FROM M_ZaiProjectYosan AS Y JOIN Kamoku AS KY ON KY.KamokuNaibuID = Y.KamokuNaibuID AND KY.Elem = 'Keihi2' WHERE Y.JimushoID = @JimushoID AND Y.NaibuID = @NaibuID AND Y.BumonNaibuID = P.BumonNaibuID), 0) AS Keihi2JikkoYosangaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi3' AND L.Tsukisu < M.Tsukisu THEN L.Net END), 0) AS Keihi3ZengetsuZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi3' AND L.Tsukisu = M.Tsukisu THEN L.Net END), 0) AS Keihi3HasseiGaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi3' THEN L.Net END), 0) AS Keihi3Zandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi3' AND L.Tsukisu < M.Tsukisu THEN L.Haifu END), 0) AS Keihi3HaifuZengetsuZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi3' AND L.Tsukisu = M.Tsukisu THEN L.Haifu END), 0) AS Keihi3HaifuHasseiGaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi3' THEN L.Haifu END), 0) AS Keihi3HaifuZandaka,
+           ISNULL((SELECT SUM(Y.YosanGaku) FROM M_ZaiProjectYosan AS Y JOIN Kamoku AS KY ON KY.KamokuNaibuID = Y.KamokuNaibuID AND KY.Elem = 'Keihi3' WHERE Y.JimushoID = @JimushoID AND Y.NaibuID = @NaibuID AND Y.BumonNaibuID = P.BumonNaibuID), 0) AS Keihi3JikkoYosangaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi4' AND L.Tsukisu < M.Tsukisu THEN L.Net END), 0) AS Keihi4ZengetsuZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi4' AND L.Tsukisu = M.Tsukisu THEN L.Net END), 0) AS Keihi4HasseiGaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi4' THEN L.Net END), 0) AS Keihi4Zandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi4' AND L.Tsukisu < M.Tsukisu THEN L.Haifu END), 0) AS Keihi4HaifuZengetsuZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi4' AND L.Tsukisu = M.Tsukisu THEN L.Haifu END), 0) AS Keihi4HaifuHasseiGaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi4' THEN L.Haifu END), 0) AS Keihi4HaifuZandaka,
+           ISNULL((SELECT SUM(Y.YosanGaku) FROM M_ZaiProjectYosan AS Y JOIN Kamoku AS KY ON KY.KamokuNaibuID = Y.KamokuNaibuID AND KY.Elem = 'Keihi4' WHERE Y.JimushoID = @JimushoID AND Y.NaibuID = @NaibuID AND Y.BumonNaibuID = P.BumonNaibuID), 0) AS Keihi4JikkoYosangaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi5' AND L.Tsukisu < M.Tsukisu THEN L.Net END), 0) AS Keihi5ZengetsuZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi5' AND L.Tsukisu = M.Tsukisu THEN L.Net END), 0) AS Keihi5HasseiGaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi5' THEN L.Net END), 0) AS Keihi5Zandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi5' AND L.Tsukisu < M.Tsukisu THEN L.Haifu END), 0) AS Keihi5HaifuZengetsuZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi5' AND L.Tsukisu = M.Tsukisu THEN L.Haifu END), 0) AS Keihi5HaifuHasseiGaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi5' THEN L.Haifu END), 0) AS Keihi5HaifuZandaka,
+           ISNULL((SELECT SUM(Y.YosanGaku) FROM M_ZaiProjectYosan AS Y JOIN Kamoku AS KY ON KY.KamokuNaibuID = Y.KamokuNaibuID AND KY.Elem = 'Keihi5' WHERE Y.JimushoID = @JimushoID AND Y.NaibuID = @NaibuID AND Y.BumonNaibuID = P.BumonNaibuID), 0) AS Keihi5JikkoYosangaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi6' AND L.Tsukisu < M.Tsukisu THEN L.Net END), 0) AS Keihi6ZengetsuZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi6' AND L.Tsukisu = M.Tsukisu THEN L.Net END), 0) AS Keihi6HasseiGaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi6' THEN L.Net END), 0) AS Keihi6Zandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi6' AND L.Tsukisu < M.Tsukisu THEN L.Haifu END), 0) AS Keihi6HaifuZengetsuZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi6' AND L.Tsukisu = M.Tsukisu THEN L.Haifu END), 0) AS Keihi6HaifuHasseiGaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi6' THEN L.Haifu END), 0) AS Keihi6HaifuZandaka,
+           ISNULL((SELECT SUM(Y.YosanGaku) FROM M_ZaiProjectYosan AS Y JOIN Kamoku AS KY ON KY.KamokuNaibuID = Y.KamokuNaibuID AND KY.Elem = 'Keihi6' WHERE Y.JimushoID = @JimushoID AND Y.NaibuID = @NaibuID AND Y.BumonNaibuID = P.BumonNaibuID), 0) AS Keihi6JikkoYosangaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi7' AND L.Tsukisu < M.Tsukisu THEN L.Net END), 0) AS Keihi7ZengetsuZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi7' AND L.Tsukisu = M.Tsukisu THEN L.Net END), 0) AS Keihi7HasseiGaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi7' THEN L.Net END), 0) AS Keihi7Zandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi7' AND L.Tsukisu < M.Tsukisu THEN L.Haifu END), 0) AS Keihi7HaifuZengetsuZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi7' AND L.Tsukisu = M.Tsukisu THEN L.Haifu END), 0) AS Keihi7HaifuHasseiGaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi7' THEN L.Haifu END), 0) AS Keihi7HaifuZandaka,
+           ISNULL((SELECT SUM(Y.YosanGaku) FROM M_ZaiProjectYosan AS Y JOIN Kamoku AS KY ON KY.KamokuNaibuID = Y.KamokuNaibuID AND KY.Elem = 'Keihi7' WHERE Y.JimushoID = @JimushoID AND Y.NaibuID = @NaibuID AND Y.BumonNaibuID = P.BumonNaibuID), 0) AS Keihi7JikkoYosangaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi8' AND L.Tsukisu < M.Tsukisu THEN L.Net END), 0) AS Keihi8ZengetsuZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi8' AND L.Tsukisu = M.Tsukisu THEN L.Net END), 0) AS Keihi8HasseiGaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi8' THEN L.Net END), 0) AS Keihi8Zandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi8' AND L.Tsukisu < M.Tsukisu THEN L.Haifu END), 0) AS Keihi8HaifuZengetsuZandaka,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi8' AND L.Tsukisu = M.Tsukisu THEN L.Haifu END), 0) AS Keihi8HaifuHasseiGaku,
+           ISNULL(SUM(CASE WHEN L.Elem = 'Keihi8' THEN L.Haifu END), 0) AS Keihi8HaifuZandaka,
+           ISNULL((SELECT SUM(Y.YosanGaku) FROM M_ZaiProjectYosan AS Y JOIN Kamoku AS KY ON KY.KamokuNaibuID = Y.KamokuNaibuID AND KY.Elem = 'Keihi8' WHERE Y.JimushoID = @JimushoID AND Y.NaibuID = @NaibuID AND Y.BumonNaibuID = P.BumonNaibuID), 0) AS Keihi8JikkoYosangaku
+      FROM M_CmmZaiKomonsakiBumonInfo AS P
+     CROSS JOIN (SELECT T.Tsukisu FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS T WHERE T.KiKbn = CAST(@KiKbn AS int)) AS M
+      LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS PP ON PP.JimushoID = P.JimushoID AND PP.NaibuID = P.NaibuID AND PP.BumonNaibuID = P.ParentBumonNaibuID
+      LEFT JOIN M_ZaiProjectInfo AS I ON I.JimushoID = P.JimushoID AND I.NaibuID = P.NaibuID AND I.BumonNaibuID = P.BumonNaibuID
+      LEFT JOIN UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS KT
+        ON KT.KiKbn = CAST(@KiKbn AS int) AND I.KanseiSetteiKbn = 1 AND CAST(I.KanseiDate AS datetime) BETWEEN KT.KikanFrom AND KT.KikanTo
+       AND ((KT.Tsukisu = 13 AND I.KanseiDateKessanKbn = 1) OR (KT.Tsukisu <> 13 AND ISNULL(I.KanseiDateKessanKbn, 0) = 0))
+      LEFT JOIN Line AS L ON L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu <= M.Tsukisu
+     WHERE P.JimushoID = @JimushoID AND P.NaibuID = @NaibuID AND P.KyotsuhiBumon = 5
+       AND (CAST(@ZenkiKanryoFlg AS int) = 1 OR NOT (ISNULL(I.KanseiSetteiKbn, 0) = 1 AND CAST(I.KanseiDate AS datetime) <
+            (SELECT MIN(T0.KikanFrom) FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS T0 WHERE T0.KiKbn = CAST(@KiKbn AS int))))
+     GROUP BY P.BumonNaibuID, P.BumonCode, P.BumonName, P.ParentBumonNaibuID, PP.BumonNaibuID, PP.BumonCode, PP.BumonName, M.Tsukisu, KT.Tsukisu
+)
+GO
+
+
+-- UF_ZaiFw2GetGokeiBumonZandaka: the department balances of the year KiKbn, in the columns of C_ZaiBumonGokeiZandaka: one row
+-- per department of the client (M_CmmZaiKomonsakiBumonInfo) and account in use (KamokuKbn '0'), and per department and total
+-- account (M_ZaiGokeiKamoku, KamokuKbn '1', summing the accounts that total into it directly or through total accounts under
+-- it). For each month 1-13: the department's debit and credit totals (UF_ZaiFwGetShiwakeTsukiMeisai), the change
+-- (HasseiGaku: debit - credit for a debit account, credit - debit for a credit account, by the total account's side for a
+-- total) and the balance from month 1 (Zandaka, from 0: no table keeps a department's opening balance); when @HaifuFlg is
+-- '1', the common-cost allocations the department receives (UF_ZaiFw2GetBumonHaifuCalc, HaifuHasseiGaku) and their sum from
+-- month 1 (HaifuRuikeiGaku), else 0. The ...KessanNashi columns leave out the settlement vouchers; the others hold them when
+-- @KessanShiwake is 'True' or '1'.
+CREATE FUNCTION UF_ZaiFw2GetGokeiBumonZandaka (@JimushoID nvarchar(20), @NaibuID int, @KiKbn int, @KessanShiwake nvarchar(10),
+    @HaifuFlg nvarchar(2))
+RETURNS TABLE
+AS
+RETURN (
+    WITH GokeiTree (GokeiNaibuID, ChildNaibuID) AS (
+        SELECT G.GokeiNaibuID, G.GokeiNaibuID
+          FROM M_ZaiGokeiKamoku AS G
+         WHERE G.JimushoID = @JimushoID AND G.NaibuID = @NaibuID
+        UNION ALL
+        SELECT T.GokeiNaibuID, C.GokeiNaibuID
+          FROM GokeiTree AS T
+          JOIN M_ZaiGokeiKamoku AS C ON C.JimushoID = @JimushoID AND C.NaibuID = @NaibuID AND C.ShukeisakiNaibuID = T.ChildNaibuID
+                                    AND C.GokeiNaibuID <> C.ShukeisakiNaibuID
+    ),
+    Haifu (BumonNaibuID, KamokuNaibuID, HN1, HN2, HN3, HN4, HN5, HN6, HN7, HN8, HN9, HN10, HN11, HN12, HN13, HF1, HF2, HF3, HF4, HF5, HF6, HF7, HF8, HF9, HF10, HF11, HF12, HF13) AS (
+        SELECT H.BumonNaibuID, H.KamokuNaibuID,
+               SUM(H.HaifuHasseiGaku1KessanNashi) AS HN1, SUM(H.HaifuHasseiGaku2KessanNashi) AS HN2, SUM(H.HaifuHasseiGaku3KessanNashi) AS HN3, SUM(H.HaifuHasseiGaku4KessanNashi) AS HN4, SUM(H.HaifuHasseiGaku5KessanNashi) AS HN5, SUM(H.HaifuHasseiGaku6KessanNashi) AS HN6, SUM(H.HaifuHasseiGaku7KessanNashi) AS HN7, SUM(H.HaifuHasseiGaku8KessanNashi) AS HN8, SUM(H.HaifuHasseiGaku9KessanNashi) AS HN9, SUM(H.HaifuHasseiGaku10KessanNashi) AS HN10, SUM(H.HaifuHasseiGaku11KessanNashi) AS HN11, SUM(H.HaifuHasseiGaku12KessanNashi) AS HN12, SUM(H.HaifuHasseiGaku13KessanNashi) AS HN13, SUM(H.HaifuHasseiGaku1) AS HF1, SUM(H.HaifuHasseiGaku2) AS HF2, SUM(H.HaifuHasseiGaku3) AS HF3, SUM(H.HaifuHasseiGaku4) AS HF4, SUM(H.HaifuHasseiGaku5) AS HF5, SUM(H.HaifuHasseiGaku6) AS HF6, SUM(H.HaifuHasseiGaku7) AS HF7, SUM(H.HaifuHasseiGaku8) AS HF8, SUM(H.HaifuHasseiGaku9) AS HF9, SUM(H.HaifuHasseiGaku10) AS HF10, SUM(H.HaifuHasseiGaku11) AS HF11, SUM(H.HaifuHasseiGaku12) AS HF12, SUM(H.HaifuHasseiGaku13) AS HF13
+          FROM UF_ZaiFw2GetBumonHaifuCalc(@JimushoID, @NaibuID, @KiKbn, @KessanShiwake) AS H
+         GROUP BY H.BumonNaibuID, H.KamokuNaibuID
+    ),
+    Kamoku (BumonNaibuID, KamokuNaibuID, ShukeisakiNaibuID, KariN1, KashiN1, KariN2, KashiN2, KariN3, KashiN3, KariN4, KashiN4, KariN5, KashiN5, KariN6, KashiN6, KariN7, KashiN7, KariN8, KashiN8, KariN9, KashiN9, KariN10, KashiN10, KariN11, KashiN11, KariN12, KashiN12, KariN13, KashiN13, KariF1, KashiF1, KariF2, KashiF2, KariF3, KashiF3, KariF4, KashiF4, KariF5, KashiF5, KariF6, KashiF6, KariF7, KashiF7, KariF8, KashiF8, KariF9, KashiF9, KariF10, KashiF10, KariF11, KashiF11, KariF12, KashiF12, KariF13, KashiF13, HN1, HN2, HN3, HN4, HN5, HN6, HN7, HN8, HN9, HN10, HN11, HN12, HN13, HF1, HF2, HF3, HF4, HF5, HF6, HF7, HF8, HF9, HF10, HF11, HF12, HF13) AS (
+        SELECT B.BumonNaibuID, K.KamokuNaibuID, K.ShukeisakiNaibuID,
+               ISNULL(SUM(CASE WHEN L.Tsukisu = 1 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN1, ISNULL(SUM(CASE WHEN L.Tsukisu = 1 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN1, ISNULL(SUM(CASE WHEN L.Tsukisu = 2 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN2, ISNULL(SUM(CASE WHEN L.Tsukisu = 2 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN2, ISNULL(SUM(CASE WHEN L.Tsukisu = 3 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN3, ISNULL(SUM(CASE WHEN L.Tsukisu = 3 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN3, ISNULL(SUM(CASE WHEN L.Tsukisu = 4 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN4, ISNULL(SUM(CASE WHEN L.Tsukisu = 4 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN4, ISNULL(SUM(CASE WHEN L.Tsukisu = 5 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN5, ISNULL(SUM(CASE WHEN L.Tsukisu = 5 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN5, ISNULL(SUM(CASE WHEN L.Tsukisu = 6 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN6, ISNULL(SUM(CASE WHEN L.Tsukisu = 6 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN6, ISNULL(SUM(CASE WHEN L.Tsukisu = 7 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN7, ISNULL(SUM(CASE WHEN L.Tsukisu = 7 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN7, ISNULL(SUM(CASE WHEN L.Tsukisu = 8 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN8, ISNULL(SUM(CASE WHEN L.Tsukisu = 8 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN8, ISNULL(SUM(CASE WHEN L.Tsukisu = 9 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN9, ISNULL(SUM(CASE WHEN L.Tsukisu = 9 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN9, ISNULL(SUM(CASE WHEN L.Tsukisu = 10 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN10, ISNULL(SUM(CASE WHEN L.Tsukisu = 10 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN10, ISNULL(SUM(CASE WHEN L.Tsukisu = 11 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN11, ISNULL(SUM(CASE WHEN L.Tsukisu = 11 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN11, ISNULL(SUM(CASE WHEN L.Tsukisu = 12 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN12, ISNULL(SUM(CASE WHEN L.Tsukisu = 12 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN12, ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN13, ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN13, ISNULL(SUM(CASE WHEN L.Tsukisu = 1 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF1, ISNULL(SUM(CASE WHEN L.Tsukisu = 1 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF1, ISNULL(SUM(CASE WHEN L.Tsukisu = 2 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF2, ISNULL(SUM(CASE WHEN L.Tsukisu = 2 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF2, ISNULL(SUM(CASE WHEN L.Tsukisu = 3 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF3, ISNULL(SUM(CASE WHEN L.Tsukisu = 3 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF3, ISNULL(SUM(CASE WHEN L.Tsukisu = 4 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF4, ISNULL(SUM(CASE WHEN L.Tsukisu = 4 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF4, ISNULL(SUM(CASE WHEN L.Tsukisu = 5 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF5, ISNULL(SUM(CASE WHEN L.Tsukisu = 5 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF5, ISNULL(SUM(CASE WHEN L.Tsukisu = 6 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF6, ISNULL(SUM(CASE WHEN L.Tsukisu = 6 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF6, ISNULL(SUM(CASE WHEN L.Tsukisu = 7 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF7, ISNULL(SUM(CASE WHEN L.Tsukisu = 7 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF7, ISNULL(SUM(CASE WHEN L.Tsukisu = 8 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF8, ISNULL(SUM(CASE WHEN L.Tsukisu = 8 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF8, ISNULL(SUM(CASE WHEN L.Tsukisu = 9 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF9, ISNULL(SUM(CASE WHEN L.Tsukisu = 9 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF9, ISNULL(SUM(CASE WHEN L.Tsukisu = 10 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF10, ISNULL(SUM(CASE WHEN L.Tsukisu = 10 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF10, ISNULL(SUM(CASE WHEN L.Tsukisu = 11 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF11, ISNULL(SUM(CASE WHEN L.Tsukisu = 11 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF11, ISNULL(SUM(CASE WHEN L.Tsukisu = 12 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF12, ISNULL(SUM(CASE WHEN L.Tsukisu = 12 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF12, ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF13, ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF13,
+               ISNULL(MAX(H.HN1), 0), ISNULL(MAX(H.HN2), 0), ISNULL(MAX(H.HN3), 0), ISNULL(MAX(H.HN4), 0), ISNULL(MAX(H.HN5), 0), ISNULL(MAX(H.HN6), 0), ISNULL(MAX(H.HN7), 0), ISNULL(MAX(H.HN8), 0), ISNULL(MAX(H.HN9), 0), ISNULL(MAX(H.HN10), 0), ISNULL(MAX(H.HN11), 0), ISNULL(MAX(H.HN12), 0), ISNULL(MAX(H.HN13), 0), ISNULL(MAX(H.HF1), 0), ISNULL(MAX(H.HF2), 0), ISNULL(MAX(H.HF3), 0), ISNULL(MAX(H.HF4), 0), ISNULL(MAX(H.HF5), 0), ISNULL(MAX(H.HF6), 0), ISNULL(MAX(H.HF7), 0), ISNULL(MAX(H.HF8), 0), ISNULL(MAX(H.HF9), 0), ISNULL(MAX(H.HF10), 0), ISNULL(MAX(H.HF11), 0), ISNULL(MAX(H.HF12), 0), ISNULL(MAX(H.HF13), 0)
+          FROM M_CmmZaiKomonsakiBumonInfo AS B
+         CROSS JOIN M_ZaiKanjoKamoku AS K
+          LEFT JOIN UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, @KiKbn) AS L ON L.BumonNaibuID = B.BumonNaibuID AND L.KamokuNaibuID = K.KamokuNaibuID
+          LEFT JOIN Haifu AS H ON H.BumonNaibuID = B.BumonNaibuID AND H.KamokuNaibuID = K.KamokuNaibuID
+         WHERE B.JimushoID = @JimushoID AND B.NaibuID = @NaibuID AND K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID AND K.ShiyoKbn = '1'
+         GROUP BY B.BumonNaibuID, K.KamokuNaibuID, K.ShukeisakiNaibuID
+    )
+    SELECT A.BumonNaibuID, B.BumonCode, A.KamokuKbn, A.GokeiNaibuID, A.GokeiCode, A.GokeiCodeChar, A.GokeiHyojiName, A.HyoKbn,
+           A.LevelKbn, A.SeifuKbn, A.ShukeisakiNaibuID,
+           A.KariN1 AS KarikataHasseiGaku1KessanNashi,
+           A.KashiN1 AS KashikataHasseiGaku1KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) AS HasseiGaku1KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) AS Zandaka1KessanNashi,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 ELSE 0 END AS HaifuHasseiGaku1KessanNashi,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 ELSE 0 END AS HaifuRuikeiGaku1KessanNashi,
+           A.KariN2 AS KarikataHasseiGaku2KessanNashi,
+           A.KashiN2 AS KashikataHasseiGaku2KessanNashi,
+           A.Sign * (A.KariN2 - A.KashiN2) AS HasseiGaku2KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) AS Zandaka2KessanNashi,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN2 ELSE 0 END AS HaifuHasseiGaku2KessanNashi,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 ELSE 0 END AS HaifuRuikeiGaku2KessanNashi,
+           A.KariN3 AS KarikataHasseiGaku3KessanNashi,
+           A.KashiN3 AS KashikataHasseiGaku3KessanNashi,
+           A.Sign * (A.KariN3 - A.KashiN3) AS HasseiGaku3KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) AS Zandaka3KessanNashi,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN3 ELSE 0 END AS HaifuHasseiGaku3KessanNashi,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 ELSE 0 END AS HaifuRuikeiGaku3KessanNashi,
+           A.KariN4 AS KarikataHasseiGaku4KessanNashi,
+           A.KashiN4 AS KashikataHasseiGaku4KessanNashi,
+           A.Sign * (A.KariN4 - A.KashiN4) AS HasseiGaku4KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) AS Zandaka4KessanNashi,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN4 ELSE 0 END AS HaifuHasseiGaku4KessanNashi,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 ELSE 0 END AS HaifuRuikeiGaku4KessanNashi,
+           A.KariN5 AS KarikataHasseiGaku5KessanNashi,
+           A.KashiN5 AS KashikataHasseiGaku5KessanNashi,
+           A.Sign * (A.KariN5 - A.KashiN5) AS HasseiGaku5KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + A.Sign * (A.KariN5 - A.KashiN5) AS Zandaka5KessanNashi,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN5 ELSE 0 END AS HaifuHasseiGaku5KessanNashi,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 + A.HN5 ELSE 0 END AS HaifuRuikeiGaku5KessanNashi,
+           A.KariN6 AS KarikataHasseiGaku6KessanNashi,
+           A.KashiN6 AS KashikataHasseiGaku6KessanNashi,
+           A.Sign * (A.KariN6 - A.KashiN6) AS HasseiGaku6KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + A.Sign * (A.KariN5 - A.KashiN5) + A.Sign * (A.KariN6 - A.KashiN6) AS Zandaka6KessanNashi,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN6 ELSE 0 END AS HaifuHasseiGaku6KessanNashi,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 + A.HN5 + A.HN6 ELSE 0 END AS HaifuRuikeiGaku6KessanNashi,
+           A.KariN7 AS KarikataHasseiGaku7KessanNashi,
+           A.KashiN7 AS KashikataHasseiGaku7KessanNashi,
+           A.Sign * (A.KariN7 - A.KashiN7) AS HasseiGaku7KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + A.Sign * (A.KariN5 - A.KashiN5) + A.Sign * (A.KariN6 - A.KashiN6) + A.Sign * (A.KariN7 - A.KashiN7) AS Zandaka7KessanNashi,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN7 ELSE 0 END AS HaifuHasseiGaku7KessanNashi,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 + A.HN5 + A.HN6 + A.HN7 ELSE 0 END AS HaifuRuikeiGaku7KessanNashi,
+           A.KariN8 AS KarikataHasseiGaku8KessanNashi,
+           A.KashiN8 AS KashikataHasseiGaku8KessanNashi,
+           A.Sign * (A.KariN8 - A.KashiN8) AS HasseiGaku8KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + A.Sign * (A.KariN5 - A.KashiN5) + A.Sign * (A.KariN6 - A.KashiN6) + A.Sign * (A.KariN7 - A.KashiN7) + A.Sign * (A.KariN8 - A.KashiN8) AS Zandaka8KessanNashi,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN8 ELSE 0 END AS HaifuHasseiGaku8KessanNashi,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 + A.HN5 + A.HN6 + A.HN7 + A.HN8 ELSE 0 END AS HaifuRuikeiGaku8KessanNashi,
+           A.KariN9 AS KarikataHasseiGaku9KessanNashi,
+           A.KashiN9 AS KashikataHasseiGaku9KessanNashi,
+           A.Sign * (A.KariN9 - A.KashiN9) AS HasseiGaku9KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + A.Sign * (A.KariN5 - A.KashiN5) + A.Sign * (A.KariN6 - A.KashiN6) + A.Sign * (A.KariN7 - A.KashiN7) + A.Sign * (A.KariN8 - A.KashiN8) + A.Sign * (A.KariN9 - A.KashiN9) AS Zandaka9KessanNashi,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN9 ELSE 0 END AS HaifuHasseiGaku9KessanNashi,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 + A.HN5 + A.HN6 + A.HN7 + A.HN8 + A.HN9 ELSE 0 END AS HaifuRuikeiGaku9KessanNashi,
+           A.KariN10 AS KarikataHasseiGaku10KessanNashi,
+           A.KashiN10 AS KashikataHasseiGaku10KessanNashi,
+           A.Sign * (A.KariN10 - A.KashiN10) AS HasseiGaku10KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + A.Sign * (A.KariN5 - A.KashiN5) + A.Sign * (A.KariN6 - A.KashiN6) + A.Sign * (A.KariN7 - A.KashiN7) + A.Sign * (A.KariN8 - A.KashiN8) + A.Sign * (A.KariN9 - A.KashiN9) + A.Sign * (A.KariN10 - A.KashiN10) AS Zandaka10KessanNashi,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN10 ELSE 0 END AS HaifuHasseiGaku10KessanNashi,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 + A.HN5 + A.HN6 + A.HN7 + A.HN8 + A.HN9 + A.HN10 ELSE 0 END AS HaifuRuikeiGaku10KessanNashi,
+           A.KariN11 AS KarikataHasseiGaku11KessanNashi,
+           A.KashiN11 AS KashikataHasseiGaku11KessanNashi,
+           A.Sign * (A.KariN11 - A.KashiN11) AS HasseiGaku11KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + A.Sign * (A.KariN5 - A.KashiN5) + A.Sign * (A.KariN6 - A.KashiN6) + A.Sign * (A.KariN7 - A.KashiN7) + A.Sign * (A.KariN8 - A.KashiN8) + A.Sign * (A.KariN9 - A.KashiN9) + A.Sign * (A.KariN10 - A.KashiN10) + A.Sign * (A.KariN11 - A.KashiN11) AS Zandaka11KessanNashi,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN11 ELSE 0 END AS HaifuHasseiGaku11KessanNashi,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 + A.HN5 + A.HN6 + A.HN7 + A.HN8 + A.HN9 + A.HN10 + A.HN11 ELSE 0 END AS HaifuRuikeiGaku11KessanNashi,
+           A.KariN12 AS KarikataHasseiGaku12KessanNashi,
+           A.KashiN12 AS KashikataHasseiGaku12KessanNashi,
+           A.Sign * (A.KariN12 - A.KashiN12) AS HasseiGaku12KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + A.Sign * (A.KariN5 - A.KashiN5) + A.Sign * (A.KariN6 - A.KashiN6) + A.Sign * (A.KariN7 - A.KashiN7) + A.Sign * (A.KariN8 - A.KashiN8) + A.Sign * (A.KariN9 - A.KashiN9) + A.Sign * (A.KariN10 - A.KashiN10) + A.Sign * (A.KariN11 - A.KashiN11) + A.Sign * (A.KariN12 - A.KashiN12) AS Zandaka12KessanNashi,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN12 ELSE 0 END AS HaifuHasseiGaku12KessanNashi,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 + A.HN5 + A.HN6 + A.HN7 + A.HN8 + A.HN9 + A.HN10 + A.HN11 + A.HN12 ELSE 0 END AS HaifuRuikeiGaku12KessanNashi,
+           A.KariN13 AS KarikataHasseiGaku13KessanNashi,
+           A.KashiN13 AS KashikataHasseiGaku13KessanNashi,
+           A.Sign * (A.KariN13 - A.KashiN13) AS HasseiGaku13KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + A.Sign * (A.KariN5 - A.KashiN5) + A.Sign * (A.KariN6 - A.KashiN6) + A.Sign * (A.KariN7 - A.KashiN7) + A.Sign * (A.KariN8 - A.KashiN8) + A.Sign * (A.KariN9 - A.KashiN9) + A.Sign * (A.KariN10 - A.KashiN10) + A.Sign * (A.KariN11 - A.KashiN11) + A.Sign * (A.KariN12 - A.KashiN12) + A.Sign * (A.KariN13 - A.KashiN13) AS Zandaka13KessanNashi,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN13 ELSE 0 END AS HaifuHasseiGaku13KessanNashi,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 + A.HN5 + A.HN6 + A.HN7 + A.HN8 + A.HN9 + A.HN10 + A.HN11 + A.HN12 + A.HN13 ELSE 0 END AS HaifuRuikeiGaku13KessanNashi,
+           A.KariF1 AS KarikataHasseiGaku1,
+           A.KashiF1 AS KashikataHasseiGaku1,
+           A.Sign * (A.KariF1 - A.KashiF1) AS HasseiGaku1,
+           A.Sign * (A.KariF1 - A.KashiF1) AS Zandaka1,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 ELSE 0 END AS HaifuHasseiGaku1,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 ELSE 0 END AS HaifuRuikeiGaku1,
+           A.KariF2 AS KarikataHasseiGaku2,
+           A.KashiF2 AS KashikataHasseiGaku2,
+           A.Sign * (A.KariF2 - A.KashiF2) AS HasseiGaku2,
+           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) AS Zandaka2,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF2 ELSE 0 END AS HaifuHasseiGaku2,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 ELSE 0 END AS HaifuRuikeiGaku2,
+           A.KariF3 AS KarikataHasseiGaku3,
+           A.KashiF3 AS KashikataHasseiGaku3,
+           A.Sign * (A.KariF3 - A.KashiF3) AS HasseiGaku3,
+           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) AS Zandaka3,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF3 ELSE 0 END AS HaifuHasseiGaku3,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 ELSE 0 END AS HaifuRuikeiGaku3,
+           A.KariF4 AS KarikataHasseiGaku4,
+           A.KashiF4 AS KashikataHasseiGaku4,
+           A.Sign * (A.KariF4 - A.KashiF4) AS HasseiGaku4,
+           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) AS Zandaka4,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF4 ELSE 0 END AS HaifuHasseiGaku4,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 ELSE 0 END AS HaifuRuikeiGaku4,
+           A.KariF5 AS KarikataHasseiGaku5,
+           A.KashiF5 AS KashikataHasseiGaku5,
+           A.Sign * (A.KariF5 - A.KashiF5) AS HasseiGaku5,
+           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + A.Sign * (A.KariF5 - A.KashiF5) AS Zandaka5,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF5 ELSE 0 END AS HaifuHasseiGaku5,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 + A.HF5 ELSE 0 END AS HaifuRuikeiGaku5,
+           A.KariF6 AS KarikataHasseiGaku6,
+           A.KashiF6 AS KashikataHasseiGaku6,
+           A.Sign * (A.KariF6 - A.KashiF6) AS HasseiGaku6,
+           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + A.Sign * (A.KariF5 - A.KashiF5) + A.Sign * (A.KariF6 - A.KashiF6) AS Zandaka6,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF6 ELSE 0 END AS HaifuHasseiGaku6,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 + A.HF5 + A.HF6 ELSE 0 END AS HaifuRuikeiGaku6,
+           A.KariF7 AS KarikataHasseiGaku7,
+           A.KashiF7 AS KashikataHasseiGaku7,
+           A.Sign * (A.KariF7 - A.KashiF7) AS HasseiGaku7,
+           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + A.Sign * (A.KariF5 - A.KashiF5) + A.Sign * (A.KariF6 - A.KashiF6) + A.Sign * (A.KariF7 - A.KashiF7) AS Zandaka7,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF7 ELSE 0 END AS HaifuHasseiGaku7,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 + A.HF5 + A.HF6 + A.HF7 ELSE 0 END AS HaifuRuikeiGaku7,
+           A.KariF8 AS KarikataHasseiGaku8,
+           A.KashiF8 AS KashikataHasseiGaku8,
+           A.Sign * (A.KariF8 - A.KashiF8) AS HasseiGaku8,
+           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + A.Sign * (A.KariF5 - A.KashiF5) + A.Sign * (A.KariF6 - A.KashiF6) + A.Sign * (A.KariF7 - A.KashiF7) + A.Sign * (A.KariF8 - A.KashiF8) AS Zandaka8,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF8 ELSE 0 END AS HaifuHasseiGaku8,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 + A.HF5 + A.HF6 + A.HF7 + A.HF8 ELSE 0 END AS HaifuRuikeiGaku8,
+           A.KariF9 AS KarikataHasseiGaku9,
+           A.KashiF9 AS KashikataHasseiGaku9,
+           A.Sign * (A.KariF9 - A.KashiF9) AS HasseiGaku9,
+           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + A.Sign * (A.KariF5 - A.KashiF5) + A.Sign * (A.KariF6 - A.KashiF6) + A.Sign * (A.KariF7 - A.KashiF7) + A.Sign * (A.KariF8 - A.KashiF8) + A.Sign * (A.KariF9 - A.KashiF9) AS Zandaka9,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF9 ELSE 0 END AS HaifuHasseiGaku9,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 + A.HF5 + A.HF6 + A.HF7 + A.HF8 + A.HF9 ELSE 0 END AS HaifuRuikeiGaku9,
+           A.KariF10 AS KarikataHasseiGaku10,
+           A.KashiF10 AS KashikataHasseiGaku10,
+           A.Sign * (A.KariF10 - A.KashiF10) AS HasseiGaku10,
+           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + A.Sign * (A.KariF5 - A.KashiF5) + A.Sign * (A.KariF6 - A.KashiF6) + A.Sign * (A.KariF7 - A.KashiF7) + A.Sign * (A.KariF8 - A.KashiF8) + A.Sign * (A.KariF9 - A.KashiF9) + A.Sign * (A.KariF10 - A.KashiF10) AS Zandaka10,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF10 ELSE 0 END AS HaifuHasseiGaku10,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 + A.HF5 + A.HF6 + A.HF7 + A.HF8 + A.HF9 + A.HF10 ELSE 0 END AS HaifuRuikeiGaku10,
+           A.KariF11 AS KarikataHasseiGaku11,
+           A.KashiF11 AS KashikataHasseiGaku11,
+           A.Sign * (A.KariF11 - A.KashiF11) AS HasseiGaku11,
+           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + A.Sign * (A.KariF5 - A.KashiF5) + A.Sign * (A.KariF6 - A.KashiF6) + A.Sign * (A.KariF7 - A.KashiF7) + A.Sign * (A.KariF8 - A.KashiF8) + A.Sign * (A.KariF9 - A.KashiF9) + A.Sign * (A.KariF10 - A.KashiF10) + A.Sign * (A.KariF11 - A.KashiF11) AS Zandaka11,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF11 ELSE 0 END AS HaifuHasseiGaku11,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 + A.HF5 + A.HF6 + A.HF7 + A.HF8 + A.HF9 + A.HF10 + A.HF11 ELSE 0 END AS HaifuRuikeiGaku11,
+           A.KariF12 AS KarikataHasseiGaku12,
+           A.KashiF12 AS KashikataHasseiGaku12,
+           A.Sign * (A.KariF12 - A.KashiF12) AS HasseiGaku12,
+           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + A.Sign * (A.KariF5 - A.KashiF5) + A.Sign * (A.KariF6 - A.KashiF6) + A.Sign * (A.KariF7 - A.KashiF7) + A.Sign * (A.KariF8 - A.KashiF8) + A.Sign * (A.KariF9 - A.KashiF9) + A.Sign * (A.KariF10 - A.KashiF10) + A.Sign * (A.KariF11 - A.KashiF11) + A.Sign * (A.KariF12 - A.KashiF12) AS Zandaka12,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF12 ELSE 0 END AS HaifuHasseiGaku12,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 + A.HF5 + A.HF6 + A.HF7 + A.HF8 + A.HF9 + A.HF10 + A.HF11 + A.HF12 ELSE 0 END AS HaifuRuikeiGaku12,
+           A.KariF13 AS KarikataHasseiGaku13,
+           A.KashiF13 AS KashikataHasseiGaku13,
+           A.Sign * (A.KariF13 - A.KashiF13) AS HasseiGaku13,
+           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + A.Sign * (A.KariF5 - A.KashiF5) + A.Sign * (A.KariF6 - A.KashiF6) + A.Sign * (A.KariF7 - A.KashiF7) + A.Sign * (A.KariF8 - A.KashiF8) + A.Sign * (A.KariF9 - A.KashiF9) + A.Sign * (A.KariF10 - A.KashiF10) + A.Sign * (A.KariF11 - A.KashiF11) + A.Sign * (A.KariF12 - A.KashiF12) + A.Sign * (A.KariF13 - A.KashiF13) AS Zandaka13,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF13 ELSE 0 END AS HaifuHasseiGaku13,
+           CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 + A.HF5 + A.HF6 + A.HF7 + A.HF8 + A.HF9 + A.HF10 + A.HF11 + A.HF12 + A.HF13 ELSE 0 END AS HaifuRuikeiGaku13
+      FROM (SELECT A0.BumonNaibuID, CAST('0' AS nvarchar(2)) AS KamokuKbn, K.KamokuNaibuID AS GokeiNaibuID, K.KamokuCode AS GokeiCode,
+                   K.KamokuCodeChar AS GokeiCodeChar, K.HyojiName AS GokeiHyojiName, K.TotalHyoKbn AS HyoKbn, K.TotalLevelKbn AS LevelKbn,
+                   K.TotalSeifuKbn AS SeifuKbn, K.ShukeisakiNaibuID, CASE WHEN K.KariKashiKbn = '1' THEN -1 ELSE 1 END AS Sign, A0.KariN1, A0.KashiN1, A0.KariN2, A0.KashiN2, A0.KariN3, A0.KashiN3, A0.KariN4, A0.KashiN4, A0.KariN5, A0.KashiN5, A0.KariN6, A0.KashiN6, A0.KariN7, A0.KashiN7, A0.KariN8, A0.KashiN8, A0.KariN9, A0.KashiN9, A0.KariN10, A0.KashiN10, A0.KariN11, A0.KashiN11, A0.KariN12, A0.KashiN12, A0.KariN13, A0.KashiN13, A0.KariF1, A0.KashiF1, A0.KariF2, A0.KashiF2, A0.KariF3, A0.KashiF3, A0.KariF4, A0.KashiF4, A0.KariF5, A0.KashiF5, A0.KariF6, A0.KashiF6, A0.KariF7, A0.KashiF7, A0.KariF8, A0.KashiF8, A0.KariF9, A0.KashiF9, A0.KariF10, A0.KashiF10, A0.KariF11, A0.KashiF11, A0.KariF12, A0.KashiF12, A0.KariF13, A0.KashiF13, A0.HN1, A0.HN2, A0.HN3, A0.HN4, A0.HN5, A0.HN6, A0.HN7, A0.HN8, A0.HN9, A0.HN10, A0.HN11, A0.HN12, A0.HN13, A0.HF1, A0.HF2, A0.HF3, A0.HF4, A0.HF5, A0.HF6, A0.HF7, A0.HF8, A0.HF9, A0.HF10, A0.HF11, A0.HF12, A0.HF13
+              FROM Kamoku AS A0
+              JOIN M_ZaiKanjoKamoku AS K ON K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID AND K.KamokuNaibuID = A0.KamokuNaibuID
+            UNION ALL
+            SELECT B0.BumonNaibuID, CAST('1' AS nvarchar(2)), G.GokeiNaibuID, G.GokeiCode, G.GokeiCodeChar, G.HyojiName, G.HyoKbn, G.LevelKbn,
+                   G.SeifuKbn, G.ShukeisakiNaibuID, CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KariN1), 0), ISNULL(SUM(A0.KashiN1), 0), ISNULL(SUM(A0.KariN2), 0), ISNULL(SUM(A0.KashiN2), 0), ISNULL(SUM(A0.KariN3), 0), ISNULL(SUM(A0.KashiN3), 0), ISNULL(SUM(A0.KariN4), 0), ISNULL(SUM(A0.KashiN4), 0), ISNULL(SUM(A0.KariN5), 0), ISNULL(SUM(A0.KashiN5), 0), ISNULL(SUM(A0.KariN6), 0), ISNULL(SUM(A0.KashiN6), 0), ISNULL(SUM(A0.KariN7), 0), ISNULL(SUM(A0.KashiN7), 0), ISNULL(SUM(A0.KariN8), 0), ISNULL(SUM(A0.KashiN8), 0), ISNULL(SUM(A0.KariN9), 0), ISNULL(SUM(A0.KashiN9), 0), ISNULL(SUM(A0.KariN10), 0), ISNULL(SUM(A0.KashiN10), 0), ISNULL(SUM(A0.KariN11), 0), ISNULL(SUM(A0.KashiN11), 0), ISNULL(SUM(A0.KariN12), 0), ISNULL(SUM(A0.KashiN12), 0), ISNULL(SUM(A0.KariN13), 0), ISNULL(SUM(A0.KashiN13), 0), ISNULL(SUM(A0.KariF1), 0), ISNULL(SUM(A0.KashiF1), 0), ISNULL(SUM(A0.KariF2), 0), ISNULL(SUM(A0.KashiF2), 0), ISNULL(SUM(A0.KariF3), 0), ISNULL(SUM(A0.KashiF3), 0), ISNULL(SUM(A0.KariF4), 0), ISNULL(SUM(A0.KashiF4), 0), ISNULL(SUM(A0.KariF5), 0), ISNULL(SUM(A0.KashiF5), 0), ISNULL(SUM(A0.KariF6), 0), ISNULL(SUM(A0.KashiF6), 0), ISNULL(SUM(A0.KariF7), 0), ISNULL(SUM(A0.KashiF7), 0), ISNULL(SUM(A0.KariF8), 0), ISNULL(SUM(A0.KashiF8), 0), ISNULL(SUM(A0.KariF9), 0), ISNULL(SUM(A0.KashiF9), 0), ISNULL(SUM(A0.KariF10), 0), ISNULL(SUM(A0.KashiF10), 0), ISNULL(SUM(A0.KariF11), 0), ISNULL(SUM(A0.KashiF11), 0), ISNULL(SUM(A0.KariF12), 0), ISNULL(SUM(A0.KashiF12), 0), ISNULL(SUM(A0.KariF13), 0), ISNULL(SUM(A0.KashiF13), 0), ISNULL(SUM(A0.HN1), 0), ISNULL(SUM(A0.HN2), 0), ISNULL(SUM(A0.HN3), 0), ISNULL(SUM(A0.HN4), 0), ISNULL(SUM(A0.HN5), 0), ISNULL(SUM(A0.HN6), 0), ISNULL(SUM(A0.HN7), 0), ISNULL(SUM(A0.HN8), 0), ISNULL(SUM(A0.HN9), 0), ISNULL(SUM(A0.HN10), 0), ISNULL(SUM(A0.HN11), 0), ISNULL(SUM(A0.HN12), 0), ISNULL(SUM(A0.HN13), 0), ISNULL(SUM(A0.HF1), 0), ISNULL(SUM(A0.HF2), 0), ISNULL(SUM(A0.HF3), 0), ISNULL(SUM(A0.HF4), 0), ISNULL(SUM(A0.HF5), 0), ISNULL(SUM(A0.HF6), 0), ISNULL(SUM(A0.HF7), 0), ISNULL(SUM(A0.HF8), 0), ISNULL(SUM(A0.HF9), 0), ISNULL(SUM(A0.HF10), 0), ISNULL(SUM(A0.HF11), 0), ISNULL(SUM(A0.HF12), 0), ISNULL(SUM(A0.HF13), 0)
+              FROM M_CmmZaiKomonsakiBumonInfo AS B0
+             CROSS JOIN M_ZaiGokeiKamoku AS G
+              LEFT JOIN GokeiTree AS T ON T.GokeiNaibuID = G.GokeiNaibuID
+              LEFT JOIN Kamoku AS A0 ON A0.BumonNaibuID = B0.BumonNaibuID AND A0.ShukeisakiNaibuID = T.ChildNaibuID
+             WHERE B0.JimushoID = @JimushoID AND B0.NaibuID = @NaibuID AND G.JimushoID = @JimushoID AND G.NaibuID = @NaibuID
+             GROUP BY B0.BumonNaibuID, G.GokeiNaibuID, G.GokeiCode, G.GokeiCodeChar, G.HyojiName, G.HyoKbn, G.LevelKbn, G.SeifuKbn,
+                   G.ShukeisakiNaibuID, G.KariKashiKbn) AS A
+      JOIN M_CmmZaiKomonsakiBumonInfo AS B ON B.JimushoID = @JimushoID AND B.NaibuID = @NaibuID AND B.BumonNaibuID = A.BumonNaibuID
+)
+GO
+
+-- UF_ZaiPjGetDaichoData: the project ledger lines of the months @FromOutputMonth-@ToOutputMonth of the year @KiKbn, in the
+-- columns of C_ZaiDaichoMeisai, for each project (department with KyotsuhiBumon 5, its code within
+-- @FromProjectCode-@ToProjectCode, '' leaving a side open). MeisaiKind 1: each side of a live voucher that stands on the
+-- project with an account of a cost element (the element whose YosoKbn of M_ZaiYosoShikibetsu, KamokuKbn '1', the
+-- account's YosoKbn starts with; Keihi1-8 count as Keihi), its month (UF_ZaiFwGetTsukiInfo; settlement vouchers in month 13,
+-- only when @KessanShiwake is '1' or 'True'), the side's account, the voucher's text, the side's tax category and rate
+-- names (ShohizeiInfoJodan, ShohizeiInfoGedan), and its amount in the element's column and in Total (debit - credit for a
+-- debit account, credit - debit for a credit account); DaichoSortKey '0' for a debit side, '1' for a credit side.
+-- MeisaiKind 2: the allocated amount of the month and account (M_ZaiProjectHaifuHassei), dated the month's last day.
+CREATE FUNCTION UF_ZaiPjGetDaichoData (@JimushoID nvarchar(20), @NaibuID int, @KiKbn nvarchar(2), @FromOutputMonth int,
+    @ToOutputMonth int, @KessanShiwake nvarchar(10), @FromProjectCode nvarchar(20), @ToProjectCode nvarchar(20))
+RETURNS TABLE
+AS
+RETURN (
+    WITH Kamoku (KamokuNaibuID, KamokuCode, KamokuCodeChar, HyojiName, Sign, Elem) AS (
+        SELECT K.KamokuNaibuID, K.KamokuCode, K.KamokuCodeChar, K.HyojiName, CASE WHEN K.KariKashiKbn = '1' THEN -1 ELSE 1 END,
+               (SELECT TOP 1 CASE WHEN E.YosoShikibetsuID LIKE 'Keihi%' THEN 'Keihi' ELSE E.YosoShikibetsuID END
+                  FROM M_ZaiYosoShikibetsu AS E
+                 WHERE E.JimushoID = @JimushoID AND E.KamokuKbn = '1' AND E.YosoKbn <> '' AND K.YosoKbn LIKE E.YosoKbn + '%'
+                   AND E.YosoShikibetsuID IN ('Zairyohi', 'Romuhi', 'Gaichuhi', 'Keihi', 'Keihi1', 'Keihi2', 'Keihi3', 'Keihi4', 'Keihi5', 'Keihi6', 'Keihi7', 'Keihi8')
+                 ORDER BY LEN(E.YosoKbn) DESC)
+          FROM M_ZaiKanjoKamoku AS K
+         WHERE K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID
+    ),
+    Project (BumonNaibuID, BumonCode) AS (
+        SELECT B.BumonNaibuID, B.BumonCode
+          FROM M_CmmZaiKomonsakiBumonInfo AS B
+         WHERE B.JimushoID = @JimushoID AND B.NaibuID = @NaibuID AND B.KyotsuhiBumon = 5
+           AND (@FromProjectCode = '' OR @FromProjectCode <= B.BumonCode) AND (@ToProjectCode = '' OR B.BumonCode <= @ToProjectCode)
+    ),
+    Tsuki (Tsukisu, KikanFrom, KikanTo) AS (
+        SELECT T.Tsukisu, T.KikanFrom, T.KikanTo
+          FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS T
+         WHERE T.KiKbn = CAST(@KiKbn AS int) AND T.Tsukisu BETWEEN @FromOutputMonth AND @ToOutputMonth
+    ),
+    Line (BumonNaibuID, MeisaiKind, SerialNumber, Tsukisu, DenpyoDate, InputSortNumber, DenpyoNumber, KamokuNaibuID, Tekiyo,
+          KazeiKbn, ZeiritsuKbn, Kari, Kashi, DaichoSortKey) AS (
+        SELECT D.KariBumonNaibuID, 1, D.SerialNumber, T.Tsukisu, CAST(D.DenpyoDate AS datetime), D.InputSortNumber, D.DenpyoNumber,
+               D.KariKamokuNaibuID, D.Tekiyo, D.KariKazeiKbn, D.KariZeiritsuKbn, ISNULL(D.Kingaku, 0), 0, '0'
+          FROM M_ZaiShiwakeDenpyo AS D
+          JOIN Tsuki AS T ON CAST(D.DenpyoDate AS datetime) BETWEEN T.KikanFrom AND T.KikanTo
+                         AND ((T.Tsukisu = 13 AND D.KessanKbn = '2') OR (T.Tsukisu <> 13 AND ISNULL(D.KessanKbn, '0') <> '2'))
+         WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0
+           AND (ISNULL(D.KessanKbn, '0') <> '2' OR @KessanShiwake IN ('1', 'True'))
+        UNION ALL
+        SELECT D.KashiBumonNaibuID, 1, D.SerialNumber, T.Tsukisu, CAST(D.DenpyoDate AS datetime), D.InputSortNumber, D.DenpyoNumber,
+               D.KashiKamokuNaibuID, D.Tekiyo, D.KashiKazeiKbn, D.KashiZeiritsuKbn, 0, ISNULL(D.Kingaku, 0), '1'
+          FROM M_ZaiShiwakeDenpyo AS D
+          JOIN Tsuki AS T ON CAST(D.DenpyoDate AS datetime) BETWEEN T.KikanFrom AND T.KikanTo
+                         AND ((T.Tsukisu = 13 AND D.KessanKbn = '2') OR (T.Tsukisu <> 13 AND ISNULL(D.KessanKbn, '0') <> '2'))
+         WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0
+           AND (ISNULL(D.KessanKbn, '0') <> '2' OR @KessanShiwake IN ('1', 'True'))
+        UNION ALL
+        SELECT H.BumonNaibuID, 2, 0, T.Tsukisu, T.KikanTo, 0, 0, H.KamokuNaibuID, '', NULL, NULL,
+               CASE WHEN K.Sign = 1 THEN ISNULL(H.HaifuHasseiGaku, 0) ELSE 0 END, CASE WHEN K.Sign = 1 THEN 0 ELSE ISNULL(H.HaifuHasseiGaku, 0) END, '2'
+          FROM M_ZaiProjectHaifuHassei AS H
+          JOIN Tsuki AS T ON T.Tsukisu = H.Tsukisu
+          JOIN Kamoku AS K ON K.KamokuNaibuID = H.KamokuNaibuID
+         WHERE H.JimushoID = @JimushoID AND H.NaibuID = @NaibuID AND H.KiKbn = CAST(@KiKbn AS int)
+    )
+    SELECT P.BumonNaibuID, P.BumonCode, L.MeisaiKind, L.SerialNumber, L.Tsukisu, L.DenpyoDate,
+           CONVERT(nvarchar(10), L.DenpyoDate, 111) AS OutputDenpyoDate, L.InputSortNumber, L.DenpyoNumber, K.KamokuCode,
+           K.KamokuCodeChar AS JiKamokuCodeChar, K.HyojiName AS KamokuHyojiName, L.Tekiyo,
+           ISNULL(C.HyojiName1, '') AS ShohizeiInfoJodan, ISNULL(Z.ZeiritsuName, '') AS ShohizeiInfoGedan,
+           CASE WHEN K.Elem = 'Zairyohi' THEN K.Sign * (L.Kari - L.Kashi) ELSE 0 END AS Zairyohi,
+           CASE WHEN K.Elem = 'Romuhi' THEN K.Sign * (L.Kari - L.Kashi) ELSE 0 END AS Romuhi,
+           CASE WHEN K.Elem = 'Gaichuhi' THEN K.Sign * (L.Kari - L.Kashi) ELSE 0 END AS Gaichuhi,
+           CASE WHEN K.Elem = 'Keihi' THEN K.Sign * (L.Kari - L.Kashi) ELSE 0 END AS Keihi,
+           K.Sign * (L.Kari - L.Kashi) AS Total, '' AS JiInvoceAddName, '' AS JiSeikyuControlKbn, CAST(0 AS bit) AS IsMenzei,
+           L.DaichoSortKey
+      FROM Line AS L
+      JOIN Project AS P ON P.BumonNaibuID = L.BumonNaibuID
+      JOIN Kamoku AS K ON K.KamokuNaibuID = L.KamokuNaibuID AND K.Elem IS NOT NULL
+      LEFT JOIN M_ZaiKazeiKbn AS C ON C.JimushoID = @JimushoID AND C.NaibuID = @NaibuID AND C.KazeiKbn = L.KazeiKbn
+      LEFT JOIN M_ZaiZeiritsu AS Z ON Z.JimushoID = @JimushoID AND Z.ZeiritsuKbn = L.ZeiritsuKbn
+                                  AND L.DenpyoDate BETWEEN Z.ZeiritsuTekiyoKikanFrom AND Z.ZeiritsuTekiyoKikanTo
+)
+GO
+
+
+-- UP_ZaiFw2ZandakaCalc: recalculates the stored balances of the client from its journal, for the current year (KiKbn '1') and
+-- the year after it ('0'): the monthly debit and credit totals (months 1-13, with and without the settlement vouchers) of
+-- every account (M_ZaiKamokuZandaka) and sub-account (M_ZaiHojoZandaka), keeping their opening balances (KishuZandaka), and
+-- of every department and account (M_ZaiBumonKamokuZandaka) and department, account and sub-account
+-- (M_ZaiBumonHojoKamokuZandaka) the journal names, as UF_ZaiFwGetShiwakeTsukiMeisai sorts the vouchers into months. Every
+-- month is recalculated, so the month ranges and @ModeFlg (0 opening, 1 carry-forward month, 2 monthly, 3 departments) ask
+-- for no less than is done; @HojinKojinKbn is taken and not used.
+CREATE PROCEDURE UP_ZaiFw2ZandakaCalc
+    @JimushoID nvarchar(20),
+    @NaibuID int,
+    @TokiCalcStartTsukisu int,
+    @TokiCalcEndTsukisu int,
+    @YokukiCalcStartTsukisu int,
+    @YokukiCalcEndTsukisu int,
+    @TokiBumonStartTsukisu int,
+    @YokukiBumonStartTsukisu int,
+    @HojinKojinKbn nvarchar(2),
+    @UpdateUserID nvarchar(20),
+    @ModeFlg int = 0
+AS
+SELECT KamokuNaibuID, KiKbn, KishuZandaka INTO #KamokuKishu
+  FROM M_ZaiKamokuZandaka WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND KiKbn IN ('0', '1');
+DELETE FROM M_ZaiKamokuZandaka WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND KiKbn IN ('0', '1');
+INSERT INTO M_ZaiKamokuZandaka (JimushoID, NaibuID, KamokuNaibuID, KiKbn, KarikataHasseiGaku1KessanNashi, KashikataHasseiGaku1KessanNashi, KarikataHasseiGaku1, KashikataHasseiGaku1, KarikataHasseiGaku2KessanNashi, KashikataHasseiGaku2KessanNashi, KarikataHasseiGaku2, KashikataHasseiGaku2, KarikataHasseiGaku3KessanNashi, KashikataHasseiGaku3KessanNashi, KarikataHasseiGaku3, KashikataHasseiGaku3, KarikataHasseiGaku4KessanNashi, KashikataHasseiGaku4KessanNashi, KarikataHasseiGaku4, KashikataHasseiGaku4, KarikataHasseiGaku5KessanNashi, KashikataHasseiGaku5KessanNashi, KarikataHasseiGaku5, KashikataHasseiGaku5, KarikataHasseiGaku6KessanNashi, KashikataHasseiGaku6KessanNashi, KarikataHasseiGaku6, KashikataHasseiGaku6, KarikataHasseiGaku7KessanNashi, KashikataHasseiGaku7KessanNashi, KarikataHasseiGaku7, KashikataHasseiGaku7, KarikataHasseiGaku8KessanNashi, KashikataHasseiGaku8KessanNashi, KarikataHasseiGaku8, KashikataHasseiGaku8, KarikataHasseiGaku9KessanNashi, KashikataHasseiGaku9KessanNashi, KarikataHasseiGaku9, KashikataHasseiGaku9, KarikataHasseiGaku10KessanNashi, KashikataHasseiGaku10KessanNashi, KarikataHasseiGaku10, KashikataHasseiGaku10, KarikataHasseiGaku11KessanNashi, KashikataHasseiGaku11KessanNashi, KarikataHasseiGaku11, KashikataHasseiGaku11, KarikataHasseiGaku12KessanNashi, KashikataHasseiGaku12KessanNashi, KarikataHasseiGaku12, KashikataHasseiGaku12, KarikataHasseiGaku13KessanNashi, KashikataHasseiGaku13KessanNashi, KarikataHasseiGaku13, KashikataHasseiGaku13, KishuZandaka, LastUpdateUserID, LastUpdateTime)
+SELECT @JimushoID, @NaibuID, K.KamokuNaibuID, Y.KiKbn,
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 1 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 1 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 1 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 1 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 2 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 2 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 2 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 2 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 3 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 3 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 3 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 3 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 4 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 4 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 4 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 4 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 5 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 5 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 5 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 5 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 6 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 6 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 6 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 6 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 7 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 7 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 7 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 7 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 8 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 8 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 8 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 8 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 9 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 9 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 9 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 9 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 10 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 10 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 10 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 10 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 11 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 11 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 11 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 11 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 12 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 12 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 12 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 12 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND 1 = 1 THEN L.Kashi END), 0),
+       ISNULL(P.KishuZandaka, 0), @UpdateUserID, GETDATE()
+  FROM M_ZaiKanjoKamoku AS K
+ CROSS JOIN (SELECT '1' AS KiKbn UNION ALL SELECT '0') AS Y
+  LEFT JOIN (SELECT 1 AS KiKbnN, L1.KamokuNaibuID, L1.HojoNaibuID, L1.BumonNaibuID, L1.Tsukisu, L1.KessanNashi, L1.Kari, L1.Kashi
+                  FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, 1) AS L1
+                UNION ALL
+                SELECT 0, L0.KamokuNaibuID, L0.HojoNaibuID, L0.BumonNaibuID, L0.Tsukisu, L0.KessanNashi, L0.Kari, L0.Kashi
+                  FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, 0) AS L0) AS L ON L.KiKbnN = CAST(Y.KiKbn AS int) AND L.KamokuNaibuID = K.KamokuNaibuID
+  LEFT JOIN #KamokuKishu AS P ON P.KamokuNaibuID = K.KamokuNaibuID AND P.KiKbn = Y.KiKbn
+ WHERE K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID
+ GROUP BY K.KamokuNaibuID, Y.KiKbn, P.KishuZandaka;
+DROP TABLE #KamokuKishu;
+SELECT KamokuNaibuID, HojoNaibuID, KiKbn, KishuZandaka INTO #HojoKishu
+  FROM M_ZaiHojoZandaka WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND KiKbn IN ('0', '1');
+DELETE FROM M_ZaiHojoZandaka WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND KiKbn IN ('0', '1');
+INSERT INTO M_ZaiHojoZandaka (JimushoID, NaibuID, KamokuNaibuID, HojoNaibuID, KiKbn, KarikataHasseiGaku1KessanNashi, KashikataHasseiGaku1KessanNashi, KarikataHasseiGaku1, KashikataHasseiGaku1, KarikataHasseiGaku2KessanNashi, KashikataHasseiGaku2KessanNashi, KarikataHasseiGaku2, KashikataHasseiGaku2, KarikataHasseiGaku3KessanNashi, KashikataHasseiGaku3KessanNashi, KarikataHasseiGaku3, KashikataHasseiGaku3, KarikataHasseiGaku4KessanNashi, KashikataHasseiGaku4KessanNashi, KarikataHasseiGaku4, KashikataHasseiGaku4, KarikataHasseiGaku5KessanNashi, KashikataHasseiGaku5KessanNashi, KarikataHasseiGaku5, KashikataHasseiGaku5, KarikataHasseiGaku6KessanNashi, KashikataHasseiGaku6KessanNashi, KarikataHasseiGaku6, KashikataHasseiGaku6, KarikataHasseiGaku7KessanNashi, KashikataHasseiGaku7KessanNashi, KarikataHasseiGaku7, KashikataHasseiGaku7, KarikataHasseiGaku8KessanNashi, KashikataHasseiGaku8KessanNashi, KarikataHasseiGaku8, KashikataHasseiGaku8, KarikataHasseiGaku9KessanNashi, KashikataHasseiGaku9KessanNashi, KarikataHasseiGaku9, KashikataHasseiGaku9, KarikataHasseiGaku10KessanNashi, KashikataHasseiGaku10KessanNashi, KarikataHasseiGaku10, KashikataHasseiGaku10, KarikataHasseiGaku11KessanNashi, KashikataHasseiGaku11KessanNashi, KarikataHasseiGaku11, KashikataHasseiGaku11, KarikataHasseiGaku12KessanNashi, KashikataHasseiGaku12KessanNashi, KarikataHasseiGaku12, KashikataHasseiGaku12, KarikataHasseiGaku13KessanNashi, KashikataHasseiGaku13KessanNashi, KarikataHasseiGaku13, KashikataHasseiGaku13, KishuZandaka, LastUpdateUserID, LastUpdateTime)
+SELECT @JimushoID, @NaibuID, H.KamokuNaibuID, H.HojoNaibuID, Y.KiKbn,
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 1 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 1 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 1 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 1 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 2 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 2 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 2 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 2 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 3 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 3 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 3 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 3 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 4 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 4 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 4 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 4 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 5 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 5 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 5 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 5 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 6 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 6 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 6 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 6 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 7 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 7 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 7 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 7 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 8 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 8 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 8 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 8 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 9 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 9 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 9 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 9 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 10 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 10 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 10 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 10 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 11 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 11 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 11 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 11 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 12 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 12 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 12 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 12 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND 1 = 1 THEN L.Kashi END), 0),
+       ISNULL(P.KishuZandaka, 0), @UpdateUserID, GETDATE()
+  FROM M_ZaiHojoKamoku AS H
+ CROSS JOIN (SELECT '1' AS KiKbn UNION ALL SELECT '0') AS Y
+  LEFT JOIN (SELECT 1 AS KiKbnN, L1.KamokuNaibuID, L1.HojoNaibuID, L1.BumonNaibuID, L1.Tsukisu, L1.KessanNashi, L1.Kari, L1.Kashi
+                  FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, 1) AS L1
+                UNION ALL
+                SELECT 0, L0.KamokuNaibuID, L0.HojoNaibuID, L0.BumonNaibuID, L0.Tsukisu, L0.KessanNashi, L0.Kari, L0.Kashi
+                  FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, 0) AS L0) AS L ON L.KiKbnN = CAST(Y.KiKbn AS int) AND L.KamokuNaibuID = H.KamokuNaibuID AND L.HojoNaibuID = H.HojoNaibuID
+  LEFT JOIN #HojoKishu AS P ON P.KamokuNaibuID = H.KamokuNaibuID AND P.HojoNaibuID = H.HojoNaibuID AND P.KiKbn = Y.KiKbn
+ WHERE H.JimushoID = @JimushoID AND H.NaibuID = @NaibuID
+ GROUP BY H.KamokuNaibuID, H.HojoNaibuID, Y.KiKbn, P.KishuZandaka;
+DROP TABLE #HojoKishu;
+DELETE FROM M_ZaiBumonKamokuZandaka WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND KiKbn IN ('0', '1');
+INSERT INTO M_ZaiBumonKamokuZandaka (JimushoID, NaibuID, BumonNaibuID, KamokuNaibuID, KiKbn, KarikataHasseiGaku1KessanNashi, KashikataHasseiGaku1KessanNashi, KarikataHasseiGaku1, KashikataHasseiGaku1, KarikataHasseiGaku2KessanNashi, KashikataHasseiGaku2KessanNashi, KarikataHasseiGaku2, KashikataHasseiGaku2, KarikataHasseiGaku3KessanNashi, KashikataHasseiGaku3KessanNashi, KarikataHasseiGaku3, KashikataHasseiGaku3, KarikataHasseiGaku4KessanNashi, KashikataHasseiGaku4KessanNashi, KarikataHasseiGaku4, KashikataHasseiGaku4, KarikataHasseiGaku5KessanNashi, KashikataHasseiGaku5KessanNashi, KarikataHasseiGaku5, KashikataHasseiGaku5, KarikataHasseiGaku6KessanNashi, KashikataHasseiGaku6KessanNashi, KarikataHasseiGaku6, KashikataHasseiGaku6, KarikataHasseiGaku7KessanNashi, KashikataHasseiGaku7KessanNashi, KarikataHasseiGaku7, KashikataHasseiGaku7, KarikataHasseiGaku8KessanNashi, KashikataHasseiGaku8KessanNashi, KarikataHasseiGaku8, KashikataHasseiGaku8, KarikataHasseiGaku9KessanNashi, KashikataHasseiGaku9KessanNashi, KarikataHasseiGaku9, KashikataHasseiGaku9, KarikataHasseiGaku10KessanNashi, KashikataHasseiGaku10KessanNashi, KarikataHasseiGaku10, KashikataHasseiGaku10, KarikataHasseiGaku11KessanNashi, KashikataHasseiGaku11KessanNashi, KarikataHasseiGaku11, KashikataHasseiGaku11, KarikataHasseiGaku12KessanNashi, KashikataHasseiGaku12KessanNashi, KarikataHasseiGaku12, KashikataHasseiGaku12, KarikataHasseiGaku13KessanNashi, KashikataHasseiGaku13KessanNashi, KarikataHasseiGaku13, KashikataHasseiGaku13, LastUpdateUserID, LastUpdateTime)
+SELECT @JimushoID, @NaibuID, L.BumonNaibuID, L.KamokuNaibuID, CAST(L.KiKbnN AS nvarchar(2)),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 1 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 1 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 1 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 1 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 2 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 2 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 2 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 2 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 3 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 3 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 3 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 3 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 4 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 4 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 4 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 4 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 5 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 5 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 5 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 5 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 6 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 6 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 6 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 6 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 7 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 7 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 7 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 7 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 8 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 8 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 8 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 8 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 9 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 9 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 9 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 9 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 10 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 10 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 10 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 10 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 11 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 11 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 11 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 11 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 12 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 12 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 12 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 12 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND 1 = 1 THEN L.Kashi END), 0),
+       @UpdateUserID, GETDATE()
+  FROM (SELECT 1 AS KiKbnN, L1.KamokuNaibuID, L1.HojoNaibuID, L1.BumonNaibuID, L1.Tsukisu, L1.KessanNashi, L1.Kari, L1.Kashi
+                  FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, 1) AS L1
+                UNION ALL
+                SELECT 0, L0.KamokuNaibuID, L0.HojoNaibuID, L0.BumonNaibuID, L0.Tsukisu, L0.KessanNashi, L0.Kari, L0.Kashi
+                  FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, 0) AS L0) AS L
+ WHERE L.BumonNaibuID IS NOT NULL AND L.BumonNaibuID <> 0
+ GROUP BY L.BumonNaibuID, L.KamokuNaibuID, L.KiKbnN;
+DELETE FROM M_ZaiBumonHojoKamokuZandaka WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND KiKbn IN ('0', '1');
+INSERT INTO M_ZaiBumonHojoKamokuZandaka (JimushoID, NaibuID, BumonNaibuID, KamokuNaibuID, HojoNaibuID, KiKbn, KarikataHasseiGaku1KessanNashi, KashikataHasseiGaku1KessanNashi, KarikataHasseiGaku1, KashikataHasseiGaku1, KarikataHasseiGaku2KessanNashi, KashikataHasseiGaku2KessanNashi, KarikataHasseiGaku2, KashikataHasseiGaku2, KarikataHasseiGaku3KessanNashi, KashikataHasseiGaku3KessanNashi, KarikataHasseiGaku3, KashikataHasseiGaku3, KarikataHasseiGaku4KessanNashi, KashikataHasseiGaku4KessanNashi, KarikataHasseiGaku4, KashikataHasseiGaku4, KarikataHasseiGaku5KessanNashi, KashikataHasseiGaku5KessanNashi, KarikataHasseiGaku5, KashikataHasseiGaku5, KarikataHasseiGaku6KessanNashi, KashikataHasseiGaku6KessanNashi, KarikataHasseiGaku6, KashikataHasseiGaku6, KarikataHasseiGaku7KessanNashi, KashikataHasseiGaku7KessanNashi, KarikataHasseiGaku7, KashikataHasseiGaku7, KarikataHasseiGaku8KessanNashi, KashikataHasseiGaku8KessanNashi, KarikataHasseiGaku8, KashikataHasseiGaku8, KarikataHasseiGaku9KessanNashi, KashikataHasseiGaku9KessanNashi, KarikataHasseiGaku9, KashikataHasseiGaku9, KarikataHasseiGaku10KessanNashi, KashikataHasseiGaku10KessanNashi, KarikataHasseiGaku10, KashikataHasseiGaku10, KarikataHasseiGaku11KessanNashi, KashikataHasseiGaku11KessanNashi, KarikataHasseiGaku11, KashikataHasseiGaku11, KarikataHasseiGaku12KessanNashi, KashikataHasseiGaku12KessanNashi, KarikataHasseiGaku12, KashikataHasseiGaku12, KarikataHasseiGaku13KessanNashi, KashikataHasseiGaku13KessanNashi, KarikataHasseiGaku13, KashikataHasseiGaku13, LastUpdateUserID, LastUpdateTime)
+SELECT @JimushoID, @NaibuID, L.BumonNaibuID, L.KamokuNaibuID, L.HojoNaibuID, CAST(L.KiKbnN AS nvarchar(2)),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 1 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 1 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 1 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 1 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 2 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 2 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 2 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 2 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 3 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 3 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 3 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 3 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 4 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 4 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 4 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 4 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 5 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 5 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 5 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 5 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 6 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 6 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 6 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 6 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 7 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 7 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 7 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 7 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 8 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 8 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 8 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 8 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 9 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 9 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 9 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 9 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 10 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 10 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 10 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 10 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 11 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 11 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 11 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 11 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 12 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 12 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 12 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 12 AND 1 = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND L.KessanNashi = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND L.KessanNashi = 1 THEN L.Kashi END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND 1 = 1 THEN L.Kari END), 0),
+           ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND 1 = 1 THEN L.Kashi END), 0),
+       @UpdateUserID, GETDATE()
+  FROM (SELECT 1 AS KiKbnN, L1.KamokuNaibuID, L1.HojoNaibuID, L1.BumonNaibuID, L1.Tsukisu, L1.KessanNashi, L1.Kari, L1.Kashi
+                  FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, 1) AS L1
+                UNION ALL
+                SELECT 0, L0.KamokuNaibuID, L0.HojoNaibuID, L0.BumonNaibuID, L0.Tsukisu, L0.KessanNashi, L0.Kari, L0.Kashi
+                  FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, 0) AS L0) AS L
+ WHERE L.BumonNaibuID IS NOT NULL AND L.BumonNaibuID <> 0 AND L.HojoNaibuID IS NOT NULL AND L.HojoNaibuID <> 0
+ GROUP BY L.BumonNaibuID, L.KamokuNaibuID, L.HojoNaibuID, L.KiKbnN;
+GO
+
+
+-- UP_ZaiFwUpdateShiwakeZeigaku: recalculates the consumption tax kept on each side of the client's live vouchers
+-- (M_ZaiShiwakeDenpyo, DeleteKbn 0) whose tax was not entered by hand (IsZeigakuOverWrite 0): a side of a category with tax
+-- (not 0, 30-36, 72, 80-82, 99) gets the tax of the voucher amount at the rate of its ZeiritsuKbn in force on the voucher
+-- date (M_ZaiZeiritsu) - amount x rate / (100 + rate) when the amount holds its tax, amount x rate / 100 when the tax is kept
+-- apart (InputKbn '1'), cut to whole yen - in KariUkeShohizei for a sales category (M_ZaiKazeiKbn.KariKashiKbn '1') or
+-- KariBaraiShohizei for the others; the other column and the sides without tax get 0. @Mode 1 takes every voucher of the
+-- client, 0 only those @UserID wrote last; @ActionKinoKbn is taken and not used.
+CREATE PROCEDURE UP_ZaiFwUpdateShiwakeZeigaku
+    @JimushoID nvarchar(20),
+    @NaibuID int,
+    @UserID nvarchar(20),
+    @Mode bit,
+    @ActionKinoKbn nvarchar(2)
+AS
+UPDATE M_ZaiShiwakeDenpyo
+   SET KariKariUkeShohizei = CASE WHEN ISNULL(KariKazeiKbn, 0) NOT IN (0, 30, 31, 32, 33, 34, 35, 36, 72, 80, 81, 82, 99) AND ISNULL((SELECT C.KariKashiKbn FROM M_ZaiKazeiKbn AS C WHERE C.JimushoID = M_ZaiShiwakeDenpyo.JimushoID AND C.NaibuID = M_ZaiShiwakeDenpyo.NaibuID AND C.KazeiKbn = M_ZaiShiwakeDenpyo.KariKazeiKbn), '0') = '1'
+              THEN CAST(CASE WHEN KariInputKbn = '1' THEN ISNULL(Kingaku, 0) * ISNULL((SELECT MAX(Z.Zeiritsu) FROM M_ZaiZeiritsu AS Z WHERE Z.JimushoID = M_ZaiShiwakeDenpyo.JimushoID AND Z.ZeiritsuKbn = M_ZaiShiwakeDenpyo.KariZeiritsuKbn AND CAST(M_ZaiShiwakeDenpyo.DenpyoDate AS datetime) BETWEEN Z.ZeiritsuTekiyoKikanFrom AND Z.ZeiritsuTekiyoKikanTo), 0) / 100
+                        ELSE ISNULL(Kingaku, 0) * ISNULL((SELECT MAX(Z.Zeiritsu) FROM M_ZaiZeiritsu AS Z WHERE Z.JimushoID = M_ZaiShiwakeDenpyo.JimushoID AND Z.ZeiritsuKbn = M_ZaiShiwakeDenpyo.KariZeiritsuKbn AND CAST(M_ZaiShiwakeDenpyo.DenpyoDate AS datetime) BETWEEN Z.ZeiritsuTekiyoKikanFrom AND Z.ZeiritsuTekiyoKikanTo), 0) / (100 + ISNULL((SELECT MAX(Z.Zeiritsu) FROM M_ZaiZeiritsu AS Z WHERE Z.JimushoID = M_ZaiShiwakeDenpyo.JimushoID AND Z.ZeiritsuKbn = M_ZaiShiwakeDenpyo.KariZeiritsuKbn AND CAST(M_ZaiShiwakeDenpyo.DenpyoDate AS datetime) BETWEEN Z.ZeiritsuTekiyoKikanFrom AND Z.ZeiritsuTekiyoKikanTo), 0)) END AS bigint) ELSE 0 END,
+       KariKariBaraiShohizei = CASE WHEN ISNULL(KariKazeiKbn, 0) NOT IN (0, 30, 31, 32, 33, 34, 35, 36, 72, 80, 81, 82, 99) AND ISNULL((SELECT C.KariKashiKbn FROM M_ZaiKazeiKbn AS C WHERE C.JimushoID = M_ZaiShiwakeDenpyo.JimushoID AND C.NaibuID = M_ZaiShiwakeDenpyo.NaibuID AND C.KazeiKbn = M_ZaiShiwakeDenpyo.KariKazeiKbn), '0') = '0'
+              THEN CAST(CASE WHEN KariInputKbn = '1' THEN ISNULL(Kingaku, 0) * ISNULL((SELECT MAX(Z.Zeiritsu) FROM M_ZaiZeiritsu AS Z WHERE Z.JimushoID = M_ZaiShiwakeDenpyo.JimushoID AND Z.ZeiritsuKbn = M_ZaiShiwakeDenpyo.KariZeiritsuKbn AND CAST(M_ZaiShiwakeDenpyo.DenpyoDate AS datetime) BETWEEN Z.ZeiritsuTekiyoKikanFrom AND Z.ZeiritsuTekiyoKikanTo), 0) / 100
+                        ELSE ISNULL(Kingaku, 0) * ISNULL((SELECT MAX(Z.Zeiritsu) FROM M_ZaiZeiritsu AS Z WHERE Z.JimushoID = M_ZaiShiwakeDenpyo.JimushoID AND Z.ZeiritsuKbn = M_ZaiShiwakeDenpyo.KariZeiritsuKbn AND CAST(M_ZaiShiwakeDenpyo.DenpyoDate AS datetime) BETWEEN Z.ZeiritsuTekiyoKikanFrom AND Z.ZeiritsuTekiyoKikanTo), 0) / (100 + ISNULL((SELECT MAX(Z.Zeiritsu) FROM M_ZaiZeiritsu AS Z WHERE Z.JimushoID = M_ZaiShiwakeDenpyo.JimushoID AND Z.ZeiritsuKbn = M_ZaiShiwakeDenpyo.KariZeiritsuKbn AND CAST(M_ZaiShiwakeDenpyo.DenpyoDate AS datetime) BETWEEN Z.ZeiritsuTekiyoKikanFrom AND Z.ZeiritsuTekiyoKikanTo), 0)) END AS bigint) ELSE 0 END,
+       KashiKariUkeShohizei = CASE WHEN ISNULL(KashiKazeiKbn, 0) NOT IN (0, 30, 31, 32, 33, 34, 35, 36, 72, 80, 81, 82, 99) AND ISNULL((SELECT C.KariKashiKbn FROM M_ZaiKazeiKbn AS C WHERE C.JimushoID = M_ZaiShiwakeDenpyo.JimushoID AND C.NaibuID = M_ZaiShiwakeDenpyo.NaibuID AND C.KazeiKbn = M_ZaiShiwakeDenpyo.KashiKazeiKbn), '0') = '1'
+              THEN CAST(CASE WHEN KashiInputKbn = '1' THEN ISNULL(Kingaku, 0) * ISNULL((SELECT MAX(Z.Zeiritsu) FROM M_ZaiZeiritsu AS Z WHERE Z.JimushoID = M_ZaiShiwakeDenpyo.JimushoID AND Z.ZeiritsuKbn = M_ZaiShiwakeDenpyo.KashiZeiritsuKbn AND CAST(M_ZaiShiwakeDenpyo.DenpyoDate AS datetime) BETWEEN Z.ZeiritsuTekiyoKikanFrom AND Z.ZeiritsuTekiyoKikanTo), 0) / 100
+                        ELSE ISNULL(Kingaku, 0) * ISNULL((SELECT MAX(Z.Zeiritsu) FROM M_ZaiZeiritsu AS Z WHERE Z.JimushoID = M_ZaiShiwakeDenpyo.JimushoID AND Z.ZeiritsuKbn = M_ZaiShiwakeDenpyo.KashiZeiritsuKbn AND CAST(M_ZaiShiwakeDenpyo.DenpyoDate AS datetime) BETWEEN Z.ZeiritsuTekiyoKikanFrom AND Z.ZeiritsuTekiyoKikanTo), 0) / (100 + ISNULL((SELECT MAX(Z.Zeiritsu) FROM M_ZaiZeiritsu AS Z WHERE Z.JimushoID = M_ZaiShiwakeDenpyo.JimushoID AND Z.ZeiritsuKbn = M_ZaiShiwakeDenpyo.KashiZeiritsuKbn AND CAST(M_ZaiShiwakeDenpyo.DenpyoDate AS datetime) BETWEEN Z.ZeiritsuTekiyoKikanFrom AND Z.ZeiritsuTekiyoKikanTo), 0)) END AS bigint) ELSE 0 END,
+       KashiKariBaraiShohizei = CASE WHEN ISNULL(KashiKazeiKbn, 0) NOT IN (0, 30, 31, 32, 33, 34, 35, 36, 72, 80, 81, 82, 99) AND ISNULL((SELECT C.KariKashiKbn FROM M_ZaiKazeiKbn AS C WHERE C.JimushoID = M_ZaiShiwakeDenpyo.JimushoID AND C.NaibuID = M_ZaiShiwakeDenpyo.NaibuID AND C.KazeiKbn = M_ZaiShiwakeDenpyo.KashiKazeiKbn), '0') = '0'
+              THEN CAST(CASE WHEN KashiInputKbn = '1' THEN ISNULL(Kingaku, 0) * ISNULL((SELECT MAX(Z.Zeiritsu) FROM M_ZaiZeiritsu AS Z WHERE Z.JimushoID = M_ZaiShiwakeDenpyo.JimushoID AND Z.ZeiritsuKbn = M_ZaiShiwakeDenpyo.KashiZeiritsuKbn AND CAST(M_ZaiShiwakeDenpyo.DenpyoDate AS datetime) BETWEEN Z.ZeiritsuTekiyoKikanFrom AND Z.ZeiritsuTekiyoKikanTo), 0) / 100
+                        ELSE ISNULL(Kingaku, 0) * ISNULL((SELECT MAX(Z.Zeiritsu) FROM M_ZaiZeiritsu AS Z WHERE Z.JimushoID = M_ZaiShiwakeDenpyo.JimushoID AND Z.ZeiritsuKbn = M_ZaiShiwakeDenpyo.KashiZeiritsuKbn AND CAST(M_ZaiShiwakeDenpyo.DenpyoDate AS datetime) BETWEEN Z.ZeiritsuTekiyoKikanFrom AND Z.ZeiritsuTekiyoKikanTo), 0) / (100 + ISNULL((SELECT MAX(Z.Zeiritsu) FROM M_ZaiZeiritsu AS Z WHERE Z.JimushoID = M_ZaiShiwakeDenpyo.JimushoID AND Z.ZeiritsuKbn = M_ZaiShiwakeDenpyo.KashiZeiritsuKbn AND CAST(M_ZaiShiwakeDenpyo.DenpyoDate AS datetime) BETWEEN Z.ZeiritsuTekiyoKikanFrom AND Z.ZeiritsuTekiyoKikanTo), 0)) END AS bigint) ELSE 0 END
+ WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND DeleteKbn = 0 AND ISNULL(IsZeigakuOverWrite, 0) = 0
+   AND (CAST(@Mode AS int) = 1 OR LastUpdateUserID = @UserID)
+GO
+
+
+-- UP_ZaiFw2SetBumonHaifugaku: stores the common-cost allocations of the year @KiKbn (UF_ZaiFw2GetBumonHaifuCalc, with the
+-- settlement vouchers in the plain columns when @KessanUmuKbn is '1' or 'True') in M_ZaiBumonHaifuHassei, one row per
+-- common-cost department, receiving department and account, replacing the client's rows of that year. Every month is
+-- stored, so @Tsuki (the month the caller changed) asks for no less.
+CREATE PROCEDURE UP_ZaiFw2SetBumonHaifugaku
+    @JimushoID nvarchar(20),
+    @NaibuID int,
+    @KiKbn int,
+    @Tsuki int,
+    @KessanUmuKbn nvarchar(10),
+    @UserID nvarchar(20)
+AS
+DELETE FROM M_ZaiBumonHaifuHassei WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND KiKbn = CAST(@KiKbn AS nvarchar(2));
+INSERT INTO M_ZaiBumonHaifuHassei (JimushoID, NaibuID, KyotsuhiBumonNaibuID, BumonNaibuID, KamokuNaibuID, KiKbn, HaifuHasseiGaku1KessanNashi, HaifuHasseiGaku1, HaifuHasseiGaku2KessanNashi, HaifuHasseiGaku2, HaifuHasseiGaku3KessanNashi, HaifuHasseiGaku3, HaifuHasseiGaku4KessanNashi, HaifuHasseiGaku4, HaifuHasseiGaku5KessanNashi, HaifuHasseiGaku5, HaifuHasseiGaku6KessanNashi, HaifuHasseiGaku6, HaifuHasseiGaku7KessanNashi, HaifuHasseiGaku7, HaifuHasseiGaku8KessanNashi, HaifuHasseiGaku8, HaifuHasseiGaku9KessanNashi, HaifuHasseiGaku9, HaifuHasseiGaku10KessanNashi, HaifuHasseiGaku10, HaifuHasseiGaku11KessanNashi, HaifuHasseiGaku11, HaifuHasseiGaku12KessanNashi, HaifuHasseiGaku12, HaifuHasseiGaku13KessanNashi, HaifuHasseiGaku13, LastUpdateUserID, LastUpdateTime)
+SELECT @JimushoID, @NaibuID, H.KyotsuhiBumonNaibuID, H.BumonNaibuID, H.KamokuNaibuID, CAST(@KiKbn AS nvarchar(2)), H.HaifuHasseiGaku1KessanNashi, H.HaifuHasseiGaku1, H.HaifuHasseiGaku2KessanNashi, H.HaifuHasseiGaku2, H.HaifuHasseiGaku3KessanNashi, H.HaifuHasseiGaku3, H.HaifuHasseiGaku4KessanNashi, H.HaifuHasseiGaku4, H.HaifuHasseiGaku5KessanNashi, H.HaifuHasseiGaku5, H.HaifuHasseiGaku6KessanNashi, H.HaifuHasseiGaku6, H.HaifuHasseiGaku7KessanNashi, H.HaifuHasseiGaku7, H.HaifuHasseiGaku8KessanNashi, H.HaifuHasseiGaku8, H.HaifuHasseiGaku9KessanNashi, H.HaifuHasseiGaku9, H.HaifuHasseiGaku10KessanNashi, H.HaifuHasseiGaku10, H.HaifuHasseiGaku11KessanNashi, H.HaifuHasseiGaku11, H.HaifuHasseiGaku12KessanNashi, H.HaifuHasseiGaku12, H.HaifuHasseiGaku13KessanNashi, H.HaifuHasseiGaku13, @UserID, GETDATE()
+  FROM UF_ZaiFw2GetBumonHaifuCalc(@JimushoID, @NaibuID, @KiKbn, CASE WHEN @KessanUmuKbn IN ('1', 'True') THEN 'True' ELSE 'False' END) AS H;
+GO
+
+
+-- UP_ZaiShiwakeDenpyoTempInsert: writes the voucher the user (@UserID) is entering to the entry tables and returns its
+-- number (DenpyoKanriNumber) as the one value of its result: a new voucher (@DenpyoKanriNumber -1) gets the client's next
+-- number; inserted at an entry position (@InsertInputSortNumber 0 or more) it moves the user's vouchers from that position
+-- one place on. The voucher row (T_ZaiShiwakeDenpyoTemp) is replaced by the given values, its note (T_ZaiFusenTemp) by the
+-- @F_ values when @IsFusen is 1 (else removed), and, when @IsHistory is 1, a history row (T_ZaiHistoryTemp) with the next
+-- history number, the @H_ values, @ActionKinoKbn and the voucher's values is added. @MainInputKbn, @IsMultiUserEnable and
+-- the @Ins_ values (an operation log of the caller) are taken and not used.
+CREATE PROCEDURE UP_ZaiShiwakeDenpyoTempInsert
+    @UserID nvarchar(20),
+    @JimushoID nvarchar(20),
+    @NaibuID int,
+    @DenpyoKanriNumber int,
+    @SerialNumber int,
+    @DeleteKbn bit,
+    @KessanKbn nvarchar(2),
+    @NaibuTorihikiKbn bit,
+    @InputSortNumber int,
+    @DenpyoNumber int,
+    @DenpyoDate datetime,
+    @KariKamokuNaibuID int,
+    @KariHojoNaibuID int,
+    @KariBumonNaibuID int,
+    @KariKingaku decimal(15,0),
+    @KariInputKbn nvarchar(2),
+    @KariZeiritsuKbn nvarchar(2),
+    @KariKazeiKbn int,
+    @KariSeikyuKbn nvarchar(2),
+    @KashiKamokuNaibuID int,
+    @KashiHojoNaibuID int,
+    @KashiBumonNaibuID int,
+    @KashiKingaku decimal(15,0),
+    @KashiInputKbn nvarchar(2),
+    @KashiZeiritsuKbn nvarchar(2),
+    @KashiKazeiKbn int,
+    @KashiSeikyuKbn nvarchar(2),
+    @Kingaku decimal(15,0),
+    @Tekiyo nvarchar(400),
+    @KariHasseigaku decimal(15,0),
+    @KariKariUkeShohizei decimal(15,0),
+    @KariKariBaraiShohizei decimal(15,0),
+    @KashiHasseigaku decimal(15,0),
+    @KashiKariUkeShohizei decimal(15,0),
+    @KashiKariBaraiShohizei decimal(15,0),
+    @TokureiName nvarchar(100),
+    @IsZeigakuOverWrite bit,
+    @IsZeigakuDenpyoOmit bit,
+    @KakuninMarkNaibuID int,
+    @InputStyleKbn nvarchar(2),
+    @ModeKbn nvarchar(2),
+    @SakuseiKbn nvarchar(2),
+    @KakuteiKbn nvarchar(2),
+    @KoshinKbn nvarchar(2),
+    @IsFusen bit,
+    @F_DeleteKbn bit = NULL,
+    @F_FusenTitle nvarchar(100) = NULL,
+    @F_FusenText nvarchar(100) = NULL,
+    @F_FusenColorKbn int = NULL,
+    @IsHistory bit,
+    @ActionKinoKbn nvarchar(2) = '00',
+    @H_Renban int = NULL,
+    @H_ActionKbn nvarchar(2) = NULL,
+    @H_UserID nvarchar(20) = NULL,
+    @InsertInputSortNumber int = -1,
+    @MainInputKbn bit = 0,
+    @IsMultiUserEnable bit = 0,
+    @Ins_DateFrom datetime = NULL,
+    @Ins_DateTo datetime = NULL,
+    @Ins_SubSystemID nvarchar(20) = NULL,
+    @Ins_SubSystemVersion int = 0,
+    @Ins_Identifier nvarchar(100) = NULL,
+    @Ins_Paramater1 nvarchar(400) = NULL,
+    @Ins_Paramater2 nvarchar(400) = NULL,
+    @Ins_Paramater3 nvarchar(400) = NULL
+AS
+DECLARE @No int;
+SET @No = @DenpyoKanriNumber;
+IF @No = -1
+    SET @No = (SELECT ISNULL(MAX(T.DenpyoKanriNumber), 0) + 1 FROM T_ZaiShiwakeDenpyoTemp AS T WHERE T.JimushoID = @JimushoID AND T.NaibuID = @NaibuID);
+IF @DenpyoKanriNumber = -1 AND @InsertInputSortNumber >= 0
+    UPDATE T_ZaiShiwakeDenpyoTemp SET InputSortNumber = InputSortNumber + 1
+     WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND LastUpdateUserID = @UserID AND InputSortNumber >= @InsertInputSortNumber;
+DELETE FROM T_ZaiShiwakeDenpyoTemp WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND DenpyoKanriNumber = @No;
+INSERT INTO T_ZaiShiwakeDenpyoTemp (JimushoID, NaibuID, DenpyoKanriNumber, SerialNumber, DeleteKbn, KessanKbn, NaibuTorihikiKbn, InputSortNumber, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariBumonNaibuID, KariKingaku, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, KashiKamokuNaibuID, KashiHojoNaibuID, KashiBumonNaibuID, KashiKingaku, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, TokureiName, IsZeigakuOverWrite, IsZeigakuDenpyoOmit, KakuninMarkNaibuID, InputStyleKbn, ModeKbn, SakuseiKbn, KakuteiKbn, KoshinKbn, LastUpdateUserID, LastUpdateTime)
+VALUES (@JimushoID, @NaibuID, @No, @SerialNumber, @DeleteKbn, @KessanKbn, @NaibuTorihikiKbn, @InputSortNumber, @DenpyoNumber, @DenpyoDate, @KariKamokuNaibuID, @KariHojoNaibuID, @KariBumonNaibuID, @KariKingaku, @KariInputKbn, @KariZeiritsuKbn, @KariKazeiKbn, @KariSeikyuKbn, @KashiKamokuNaibuID, @KashiHojoNaibuID, @KashiBumonNaibuID, @KashiKingaku, @KashiInputKbn, @KashiZeiritsuKbn, @KashiKazeiKbn, @KashiSeikyuKbn, @Kingaku, @Tekiyo, @KariHasseigaku, @KariKariUkeShohizei, @KariKariBaraiShohizei, @KashiHasseigaku, @KashiKariUkeShohizei, @KashiKariBaraiShohizei, @TokureiName, @IsZeigakuOverWrite, @IsZeigakuDenpyoOmit, @KakuninMarkNaibuID, @InputStyleKbn, @ModeKbn, @SakuseiKbn, @KakuteiKbn, @KoshinKbn, @UserID, GETDATE());
+DELETE FROM T_ZaiFusenTemp WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND DenpyoKanriNumber = @No;
+IF @IsFusen = 1
+    INSERT INTO T_ZaiFusenTemp (JimushoID, NaibuID, DenpyoKanriNumber, SerialNumber, DeleteKbn, FusenTitle, FusenText, FusenColorKbn, LastUpdateUserID, LastUpdateTime)
+    VALUES (@JimushoID, @NaibuID, @No, @SerialNumber, @F_DeleteKbn, @F_FusenTitle, @F_FusenText, @F_FusenColorKbn, @UserID, GETDATE());
+IF @IsHistory = 1
+    INSERT INTO T_ZaiHistoryTemp (JimushoID, NaibuID, DenpyoKanriNumber, RirekiKanriNumber, Renban, ActionKbn, UserID, TimeStampDate, ActionKinoKbn,
+                                  SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariBumonNaibuID, KariKingaku, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, KashiKamokuNaibuID, KashiHojoNaibuID, KashiBumonNaibuID, KashiKingaku, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, TokureiName, IsZeigakuOverWrite, IsZeigakuDenpyoOmit, LastUpdateUserID, LastUpdateTime)
+    VALUES (@JimushoID, @NaibuID, @No,
+            (SELECT ISNULL(MAX(H.RirekiKanriNumber), 0) + 1 FROM T_ZaiHistoryTemp AS H WHERE H.JimushoID = @JimushoID AND H.NaibuID = @NaibuID AND H.DenpyoKanriNumber = @No),
+            @H_Renban, @H_ActionKbn, @H_UserID, GETDATE(), @ActionKinoKbn,
+            @SerialNumber, @DeleteKbn, @KessanKbn, @DenpyoNumber, @DenpyoDate, @KariKamokuNaibuID, @KariHojoNaibuID, @KariBumonNaibuID, @KariKingaku, @KariInputKbn, @KariZeiritsuKbn, @KariKazeiKbn, @KariSeikyuKbn, @KashiKamokuNaibuID, @KashiHojoNaibuID, @KashiBumonNaibuID, @KashiKingaku, @KashiInputKbn, @KashiZeiritsuKbn, @KashiKazeiKbn, @KashiSeikyuKbn, @Kingaku, @Tekiyo, @KariHasseigaku, @KariKariUkeShohizei, @KariKariBaraiShohizei, @KashiHasseigaku, @KashiKariUkeShohizei, @KashiKariBaraiShohizei, @TokureiName, @IsZeigakuOverWrite, @IsZeigakuDenpyoOmit, @UserID, GETDATE());
+SELECT @No AS DenpyoKanriNumber;
+GO
+
+-- UP_ZaiSpSetSiwakeNumbering: renumbers the live vouchers (M_ZaiShiwakeDenpyo, DeleteKbn 0) of the months @FromTsuki-@ToTsuki
+-- of the year @KiKbn (UF_ZaiFwGetTsukiInfo: 1 the current year, 0 the next one, whose months may come as 14-16; month 13 the
+-- settlement vouchers). The lines that shared a voucher number in a month keep sharing their new one. Numbers run from
+-- @StartNo: anew in each month (@NumberingShiteiKbn '0') or on through the months ('1'), in the months' entry order
+-- (@NumberingOrderKbn '0': month, then the first InputSortNumber) or by date ('1': month when numbered per month, then the
+-- first DenpyoDate, then the first InputSortNumber). LastUpdateUserID/LastUpdateTime record the change.
+CREATE PROCEDURE UP_ZaiSpSetSiwakeNumbering
+    @JimushoID nvarchar(20),
+    @NaibuID int,
+    @KiKbn nvarchar(2),
+    @FromTsuki int,
+    @ToTsuki int,
+    @NumberingOrderKbn nvarchar(2),
+    @NumberingShiteiKbn nvarchar(2),
+    @StartNo int,
+    @UpdateUserID nvarchar(20)
+AS
+UPDATE D
+   SET DenpyoNumber = N.NewNumber, LastUpdateUserID = @UpdateUserID, LastUpdateTime = GETDATE()
+  FROM M_ZaiShiwakeDenpyo AS D
+  JOIN (SELECT G.Tsukisu, G.DenpyoNumber,
+               @StartNo - 1 + ROW_NUMBER() OVER (PARTITION BY CASE WHEN CAST(@NumberingShiteiKbn AS nvarchar(2)) = '1' THEN 0 ELSE G.Tsukisu END
+                                                 ORDER BY CASE WHEN CAST(@NumberingOrderKbn AS nvarchar(2)) = '1' AND CAST(@NumberingShiteiKbn AS nvarchar(2)) = '1' THEN 0 ELSE G.Tsukisu END,
+                                                          CASE WHEN CAST(@NumberingOrderKbn AS nvarchar(2)) = '1' THEN G.FirstDate ELSE NULL END,
+                                                          G.FirstSort, G.DenpyoNumber) AS NewNumber
+          FROM (SELECT T.Tsukisu, D0.DenpyoNumber, MIN(CAST(D0.DenpyoDate AS datetime)) AS FirstDate, MIN(D0.InputSortNumber) AS FirstSort
+                  FROM M_ZaiShiwakeDenpyo AS D0
+                  JOIN UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS T
+                    ON T.KiKbn = CAST(@KiKbn AS int)
+                   AND T.Tsukisu BETWEEN CASE WHEN CAST(@KiKbn AS int) = 0 AND @FromTsuki > 13 THEN @FromTsuki - 13 ELSE @FromTsuki END
+                                     AND CASE WHEN CAST(@KiKbn AS int) = 0 AND @ToTsuki > 13 THEN @ToTsuki - 13 ELSE @ToTsuki END
+                   AND CAST(D0.DenpyoDate AS datetime) BETWEEN T.KikanFrom AND T.KikanTo
+                   AND ((T.Tsukisu = 13 AND D0.KessanKbn = '2') OR (T.Tsukisu <> 13 AND ISNULL(D0.KessanKbn, '0') <> '2'))
+                 WHERE D0.JimushoID = @JimushoID AND D0.NaibuID = @NaibuID AND D0.DeleteKbn = 0
+                 GROUP BY T.Tsukisu, D0.DenpyoNumber) AS G) AS N ON N.DenpyoNumber = D.DenpyoNumber
+  JOIN UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS T2
+    ON T2.KiKbn = CAST(@KiKbn AS int) AND T2.Tsukisu = N.Tsukisu AND CAST(D.DenpyoDate AS datetime) BETWEEN T2.KikanFrom AND T2.KikanTo
+   AND ((T2.Tsukisu = 13 AND D.KessanKbn = '2') OR (T2.Tsukisu <> 13 AND ISNULL(D.KessanKbn, '0') <> '2'))
+ WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0
+GO
+
+-- UP_ZaiSpSetShiwakeKazeiKubunDefault: gives each side of the live vouchers of the months @FromTsuki-@ToTsuki of the year
+-- @KiKbn (as UP_ZaiSpSetSiwakeNumbering takes them) the tax category, rate and input kind its account sets
+-- (M_ZaiKanjoKamoku.KazeiKbn, ZeirituKbn, InputKbn), or its sub-account when that sets a category (M_ZaiHojoKamoku).
+-- The tax amounts are left as they are (UP_ZaiFwUpdateShiwakeZeigaku recalculates them); @IsAlwaysCalc is taken and not used.
+CREATE PROCEDURE UP_ZaiSpSetShiwakeKazeiKubunDefault
+    @JimushoID nvarchar(20),
+    @NaibuID int,
+    @KiKbn nvarchar(2),
+    @FromTsuki int,
+    @ToTsuki int,
+    @UpdateUserID nvarchar(20),
+    @IsAlwaysCalc bit = 0
+AS
+UPDATE D
+   SET KariKazeiKbn = CASE WHEN KariH.KazeiKbn IS NOT NULL THEN KariH.KazeiKbn ELSE KariK.KazeiKbn END,
+       KariZeiritsuKbn = CASE WHEN KariH.KazeiKbn IS NOT NULL THEN KariH.ZeirituKbn ELSE KariK.ZeirituKbn END,
+       KariInputKbn = CASE WHEN KariH.KazeiKbn IS NOT NULL THEN KariH.InputKbn ELSE KariK.InputKbn END,
+       KashiKazeiKbn = CASE WHEN KashiH.KazeiKbn IS NOT NULL THEN KashiH.KazeiKbn ELSE KashiK.KazeiKbn END,
+       KashiZeiritsuKbn = CASE WHEN KashiH.KazeiKbn IS NOT NULL THEN KashiH.ZeirituKbn ELSE KashiK.ZeirituKbn END,
+       KashiInputKbn = CASE WHEN KashiH.KazeiKbn IS NOT NULL THEN KashiH.InputKbn ELSE KashiK.InputKbn END,
+       LastUpdateUserID = @UpdateUserID, LastUpdateTime = GETDATE()
+  FROM M_ZaiShiwakeDenpyo AS D
+  JOIN UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS T
+    ON T.KiKbn = CAST(@KiKbn AS int)
+   AND T.Tsukisu BETWEEN CASE WHEN CAST(@KiKbn AS int) = 0 AND @FromTsuki > 13 THEN @FromTsuki - 13 ELSE @FromTsuki END
+                     AND CASE WHEN CAST(@KiKbn AS int) = 0 AND @ToTsuki > 13 THEN @ToTsuki - 13 ELSE @ToTsuki END
+   AND CAST(D.DenpyoDate AS datetime) BETWEEN T.KikanFrom AND T.KikanTo
+   AND ((T.Tsukisu = 13 AND D.KessanKbn = '2') OR (T.Tsukisu <> 13 AND ISNULL(D.KessanKbn, '0') <> '2'))
+  JOIN M_ZaiKanjoKamoku AS KariK ON KariK.JimushoID = D.JimushoID AND KariK.NaibuID = D.NaibuID AND KariK.KamokuNaibuID = D.KariKamokuNaibuID
+  JOIN M_ZaiKanjoKamoku AS KashiK ON KashiK.JimushoID = D.JimushoID AND KashiK.NaibuID = D.NaibuID AND KashiK.KamokuNaibuID = D.KashiKamokuNaibuID
+  LEFT JOIN M_ZaiHojoKamoku AS KariH ON KariH.JimushoID = D.JimushoID AND KariH.NaibuID = D.NaibuID AND KariH.KamokuNaibuID = D.KariKamokuNaibuID
+                                    AND KariH.HojoNaibuID = D.KariHojoNaibuID
+  LEFT JOIN M_ZaiHojoKamoku AS KashiH ON KashiH.JimushoID = D.JimushoID AND KashiH.NaibuID = D.NaibuID AND KashiH.KamokuNaibuID = D.KashiKamokuNaibuID
+                                     AND KashiH.HojoNaibuID = D.KashiHojoNaibuID
+ WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0
+GO
+
+
+-- UP_ZaiSwShiwakeWriteKariDBToHonDB: after an entry was cut off, writes the vouchers the users of @UserID (one user or a
+-- comma-separated list) left in the entry table (T_ZaiShiwakeDenpyoTemp, by LastUpdateUserID) to the journal
+-- (M_ZaiShiwakeDenpyo): a voucher with a SerialNumber replaces that journal row, a new one gets the client's next serial
+-- numbers in entry order; the entry rows and their notes and history (T_ZaiFusenTemp, T_ZaiHistoryTemp) are removed. The
+-- result (the table SerialNumberData) lists the SerialNumber of every voucher written. @HojinKojinKbn and @ProcessKbn are
+-- taken and not used.
+CREATE PROCEDURE UP_ZaiSwShiwakeWriteKariDBToHonDB
+    @JimushoID nvarchar(20),
+    @NaibuID int,
+    @UpdateUserID nvarchar(20),
+    @HojinKojinKbn nvarchar(2),
+    @UserID nvarchar(max),
+    @ProcessKbn int
+AS
+SELECT T.DenpyoKanriNumber,
+       CASE WHEN ISNULL(T.SerialNumber, 0) > 0 THEN T.SerialNumber
+            ELSE (SELECT ISNULL(MAX(D.SerialNumber), 0) FROM M_ZaiShiwakeDenpyo AS D WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID)
+                 + ROW_NUMBER() OVER (PARTITION BY CASE WHEN ISNULL(T.SerialNumber, 0) > 0 THEN 1 ELSE 0 END ORDER BY T.InputSortNumber, T.DenpyoKanriNumber) END AS SerialNumber
+  INTO #Restore
+  FROM T_ZaiShiwakeDenpyoTemp AS T
+ WHERE T.JimushoID = @JimushoID AND T.NaibuID = @NaibuID AND T.LastUpdateUserID IN (SELECT U.Item FROM UF_FwkSplitText(@UserID) AS U);
+DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND SerialNumber IN (SELECT R.SerialNumber FROM #Restore AS R);
+INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, NaibuTorihikiKbn, InputSortNumber, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariBumonNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, KashiKamokuNaibuID, KashiHojoNaibuID, KashiBumonNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, KakuninMarkNaibuID, InputStyleKbn, ModeKbn, TokureiName, IsZeigakuOverWrite, IsZeigakuDenpyoOmit, LastUpdateUserID, LastUpdateTime)
+SELECT T.JimushoID, T.NaibuID, R.SerialNumber, T.DeleteKbn, T.KessanKbn, T.NaibuTorihikiKbn, T.InputSortNumber, T.DenpyoNumber, T.DenpyoDate, T.KariKamokuNaibuID, T.KariHojoNaibuID, T.KariBumonNaibuID, T.KariKingaku, T.KariHasseigaku, T.KariKariUkeShohizei, T.KariKariBaraiShohizei, T.KariInputKbn, T.KariZeiritsuKbn, T.KariKazeiKbn, T.KariSeikyuKbn, T.KashiKamokuNaibuID, T.KashiHojoNaibuID, T.KashiBumonNaibuID, T.KashiKingaku, T.KashiHasseigaku, T.KashiKariUkeShohizei, T.KashiKariBaraiShohizei, T.KashiInputKbn, T.KashiZeiritsuKbn, T.KashiKazeiKbn, T.KashiSeikyuKbn, T.Kingaku, T.Tekiyo, T.KakuninMarkNaibuID, T.InputStyleKbn, T.ModeKbn, T.TokureiName, T.IsZeigakuOverWrite, T.IsZeigakuDenpyoOmit, @UpdateUserID, GETDATE()
+  FROM T_ZaiShiwakeDenpyoTemp AS T
+  JOIN #Restore AS R ON R.DenpyoKanriNumber = T.DenpyoKanriNumber
+ WHERE T.JimushoID = @JimushoID AND T.NaibuID = @NaibuID;
+DELETE FROM T_ZaiFusenTemp WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND DenpyoKanriNumber IN (SELECT R.DenpyoKanriNumber FROM #Restore AS R);
+DELETE FROM T_ZaiHistoryTemp WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND DenpyoKanriNumber IN (SELECT R.DenpyoKanriNumber FROM #Restore AS R);
+DELETE FROM T_ZaiShiwakeDenpyoTemp WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND DenpyoKanriNumber IN (SELECT R.DenpyoKanriNumber FROM #Restore AS R);
+SELECT R.SerialNumber FROM #Restore AS R ORDER BY R.SerialNumber;
+DROP TABLE #Restore;
+GO
+
+
+-- UP_ZaiSpSetIkkatsuChikan: the bulk replacement of the journal for the live vouchers whose SerialNumber is in @SerialNumber
+-- (a comma-separated list the screen chose). On each side that meets the given @Before values (account code, sub-account
+-- code, department code, tax category and rate; an empty or NULL value meets every side), the given @After values replace
+-- the account (sub-account then 0 unless one is given), sub-account, department, tax category and rate; the voucher's amount
+-- (where it equals @BeforeKingaku, when given), its text (@BeforeTekiyo replaced by @AfterTekiyo wherever it stands, or
+-- set to @AfterTekiyo), its day of the month (where it equals @BeforeHi, when given) and its settlement kind take their
+-- @After values. @Mode 1 only shows the result: the vouchers as they would be, in the columns of C_ZaiTannitsuInfo; @Mode 0
+-- also writes them (LastUpdateUserID @UpdateUserID). @KiKbn, @FromTsuki, @ToTsuki, @BeforeTsuki, @AfterTsuki are taken
+-- and not used: the screen has chosen the vouchers, and a move to another month is left to it.
+CREATE PROCEDURE UP_ZaiSpSetIkkatsuChikan
+    @JimushoID nvarchar(20),
+    @NaibuID int,
+    @KiKbn int,
+    @FromTsuki int,
+    @ToTsuki int,
+    @BeforeTsuki nvarchar(400) = NULL,
+    @BeforeHi nvarchar(400) = NULL,
+    @BeforeKamokuCode nvarchar(400) = NULL,
+    @BeforeHojoCode nvarchar(400) = NULL,
+    @BeforeBumonCode nvarchar(400) = NULL,
+    @BeforeKingaku nvarchar(400) = NULL,
+    @BeforeTekiyo nvarchar(400) = NULL,
+    @BeforeKazeikbn nvarchar(400) = NULL,
+    @BeforeZeiritsukbn nvarchar(400) = NULL,
+    @BeforeKessankbn nvarchar(400) = NULL,
+    @AfterTsuki nvarchar(400) = NULL,
+    @AfterHi nvarchar(400) = NULL,
+    @AfterKamokuCode nvarchar(400) = NULL,
+    @AfterHojoCode nvarchar(400) = NULL,
+    @AfterBumonCode nvarchar(400) = NULL,
+    @AfterKingaku nvarchar(400) = NULL,
+    @AfterTekiyo nvarchar(400) = NULL,
+    @AfterKazeikbn nvarchar(400) = NULL,
+    @AfterZeiritsukbn nvarchar(400) = NULL,
+    @AfterKessankbn nvarchar(400) = NULL,
+    @SerialNumber nvarchar(max),
+    @UpdateUserID nvarchar(20),
+    @Mode int
+AS
+IF @Mode = 0
+    UPDATE M_ZaiShiwakeDenpyo
+       SET KariKamokuNaibuID = A.KariKamokuNaibuID,
+       KariHojoNaibuID = A.KariHojoNaibuID,
+       KariBumonNaibuID = A.KariBumonNaibuID,
+       KariKazeiKbn = A.KariKazeiKbn,
+       KariZeiritsuKbn = A.KariZeiritsuKbn,
+       KashiKamokuNaibuID = A.KashiKamokuNaibuID,
+       KashiHojoNaibuID = A.KashiHojoNaibuID,
+       KashiBumonNaibuID = A.KashiBumonNaibuID,
+       KashiKazeiKbn = A.KashiKazeiKbn,
+       KashiZeiritsuKbn = A.KashiZeiritsuKbn,
+       Kingaku = A.Kingaku,
+       Tekiyo = A.Tekiyo,
+       DenpyoDate = A.DenpyoDate,
+       KessanKbn = A.KessanKbn,
+           LastUpdateUserID = @UpdateUserID, LastUpdateTime = GETDATE()
+      FROM (SELECT D.JimushoID,
+               D.NaibuID,
+               D.SerialNumber,
+               CASE WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KariK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KariH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KariB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KariKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KariZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterKamokuCode AS nvarchar(400)), '') <> '' THEN (SELECT NK.KamokuNaibuID FROM M_ZaiKanjoKamoku AS NK WHERE NK.JimushoID = D.JimushoID AND NK.NaibuID = D.NaibuID AND NK.KamokuCode = CAST(@AfterKamokuCode AS int)) ELSE D.KariKamokuNaibuID END AS KariKamokuNaibuID,
+               CASE WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KariK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KariH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KariB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KariKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KariZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterHojoCode AS nvarchar(400)), '') <> '' THEN ISNULL((SELECT NH.HojoNaibuID FROM M_ZaiHojoKamoku AS NH WHERE NH.JimushoID = D.JimushoID AND NH.NaibuID = D.NaibuID AND NH.KamokuNaibuID = (CASE WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KariK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KariH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KariB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KariKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KariZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterKamokuCode AS nvarchar(400)), '') <> '' THEN (SELECT NK.KamokuNaibuID FROM M_ZaiKanjoKamoku AS NK WHERE NK.JimushoID = D.JimushoID AND NK.NaibuID = D.NaibuID AND NK.KamokuCode = CAST(@AfterKamokuCode AS int)) ELSE D.KariKamokuNaibuID END) AND NH.HojoCode = CAST(@AfterHojoCode AS nvarchar(20))), 0) WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KariK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KariH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KariB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KariKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KariZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterKamokuCode AS nvarchar(400)), '') <> '' THEN 0 ELSE D.KariHojoNaibuID END AS KariHojoNaibuID,
+               CASE WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KariK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KariH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KariB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KariKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KariZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterBumonCode AS nvarchar(400)), '') <> '' THEN ISNULL((SELECT NB.BumonNaibuID FROM M_CmmZaiKomonsakiBumonInfo AS NB WHERE NB.JimushoID = D.JimushoID AND NB.NaibuID = D.NaibuID AND NB.BumonCode = CAST(@AfterBumonCode AS nvarchar(20))), D.KariBumonNaibuID) ELSE D.KariBumonNaibuID END AS KariBumonNaibuID,
+               CASE WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KariK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KariH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KariB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KariKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KariZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterKazeikbn AS nvarchar(400)), '') <> '' THEN CAST(@AfterKazeikbn AS int) ELSE D.KariKazeiKbn END AS KariKazeiKbn,
+               CASE WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KariK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KariH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KariB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KariKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KariZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterZeiritsukbn AS nvarchar(400)), '') <> '' THEN CAST(@AfterZeiritsukbn AS nvarchar(2)) ELSE D.KariZeiritsuKbn END AS KariZeiritsuKbn,
+               CASE WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KashiK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KashiH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KashiB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KashiKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KashiZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterKamokuCode AS nvarchar(400)), '') <> '' THEN (SELECT NK.KamokuNaibuID FROM M_ZaiKanjoKamoku AS NK WHERE NK.JimushoID = D.JimushoID AND NK.NaibuID = D.NaibuID AND NK.KamokuCode = CAST(@AfterKamokuCode AS int)) ELSE D.KashiKamokuNaibuID END AS KashiKamokuNaibuID,
+               CASE WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KashiK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KashiH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KashiB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KashiKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KashiZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterHojoCode AS nvarchar(400)), '') <> '' THEN ISNULL((SELECT NH.HojoNaibuID FROM M_ZaiHojoKamoku AS NH WHERE NH.JimushoID = D.JimushoID AND NH.NaibuID = D.NaibuID AND NH.KamokuNaibuID = (CASE WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KashiK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KashiH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KashiB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KashiKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KashiZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterKamokuCode AS nvarchar(400)), '') <> '' THEN (SELECT NK.KamokuNaibuID FROM M_ZaiKanjoKamoku AS NK WHERE NK.JimushoID = D.JimushoID AND NK.NaibuID = D.NaibuID AND NK.KamokuCode = CAST(@AfterKamokuCode AS int)) ELSE D.KashiKamokuNaibuID END) AND NH.HojoCode = CAST(@AfterHojoCode AS nvarchar(20))), 0) WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KashiK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KashiH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KashiB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KashiKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KashiZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterKamokuCode AS nvarchar(400)), '') <> '' THEN 0 ELSE D.KashiHojoNaibuID END AS KashiHojoNaibuID,
+               CASE WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KashiK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KashiH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KashiB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KashiKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KashiZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterBumonCode AS nvarchar(400)), '') <> '' THEN ISNULL((SELECT NB.BumonNaibuID FROM M_CmmZaiKomonsakiBumonInfo AS NB WHERE NB.JimushoID = D.JimushoID AND NB.NaibuID = D.NaibuID AND NB.BumonCode = CAST(@AfterBumonCode AS nvarchar(20))), D.KashiBumonNaibuID) ELSE D.KashiBumonNaibuID END AS KashiBumonNaibuID,
+               CASE WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KashiK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KashiH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KashiB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KashiKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KashiZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterKazeikbn AS nvarchar(400)), '') <> '' THEN CAST(@AfterKazeikbn AS int) ELSE D.KashiKazeiKbn END AS KashiKazeiKbn,
+               CASE WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KashiK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KashiH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KashiB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KashiKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KashiZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterZeiritsukbn AS nvarchar(400)), '') <> '' THEN CAST(@AfterZeiritsukbn AS nvarchar(2)) ELSE D.KashiZeiritsuKbn END AS KashiZeiritsuKbn,
+               CASE WHEN ISNULL(CAST(@AfterKingaku AS nvarchar(400)), '') <> '' AND (NOT (ISNULL(CAST(@BeforeKingaku AS nvarchar(400)), '') <> '') OR D.Kingaku = CAST(@BeforeKingaku AS decimal(15,0))) THEN CAST(@AfterKingaku AS decimal(15,0)) ELSE D.Kingaku END AS Kingaku,
+               CASE WHEN ISNULL(CAST(@BeforeTekiyo AS nvarchar(400)), '') <> '' THEN REPLACE(ISNULL(D.Tekiyo, ''), CAST(@BeforeTekiyo AS nvarchar(400)), ISNULL(CAST(@AfterTekiyo AS nvarchar(400)), '')) WHEN ISNULL(CAST(@AfterTekiyo AS nvarchar(400)), '') <> '' THEN CAST(@AfterTekiyo AS nvarchar(400)) ELSE D.Tekiyo END AS Tekiyo,
+               CASE WHEN ISNULL(CAST(@AfterHi AS nvarchar(400)), '') <> '' AND (NOT (ISNULL(CAST(@BeforeHi AS nvarchar(400)), '') <> '') OR DAY(D.DenpyoDate) = CAST(@BeforeHi AS int)) THEN DATEADD(day, CAST(@AfterHi AS int) - DAY(D.DenpyoDate), CAST(D.DenpyoDate AS datetime)) ELSE CAST(D.DenpyoDate AS datetime) END AS DenpyoDate,
+               CASE WHEN ISNULL(CAST(@AfterKessankbn AS nvarchar(400)), '') <> '' THEN CAST(@AfterKessankbn AS nvarchar(2)) ELSE D.KessanKbn END AS KessanKbn,
+               D.DeleteKbn,
+               D.NaibuTorihikiKbn,
+               D.InputSortNumber,
+               D.DenpyoNumber,
+               D.KariKingaku,
+               D.KariInputKbn,
+               D.KariSeikyuKbn,
+               D.KashiKingaku,
+               D.KashiInputKbn,
+               D.KashiSeikyuKbn,
+               D.KakuninMarkNaibuID,
+               D.InputStyleKbn,
+               D.ModeKbn,
+               D.TokureiName,
+               D.IsZeigakuOverWrite,
+               D.IsZeigakuDenpyoOmit
+          FROM M_ZaiShiwakeDenpyo AS D
+          LEFT JOIN M_ZaiKanjoKamoku AS KariK ON KariK.JimushoID = D.JimushoID AND KariK.NaibuID = D.NaibuID AND KariK.KamokuNaibuID = D.KariKamokuNaibuID
+          LEFT JOIN M_ZaiKanjoKamoku AS KashiK ON KashiK.JimushoID = D.JimushoID AND KashiK.NaibuID = D.NaibuID AND KashiK.KamokuNaibuID = D.KashiKamokuNaibuID
+          LEFT JOIN M_ZaiHojoKamoku AS KariH ON KariH.JimushoID = D.JimushoID AND KariH.NaibuID = D.NaibuID AND KariH.KamokuNaibuID = D.KariKamokuNaibuID AND KariH.HojoNaibuID = D.KariHojoNaibuID
+          LEFT JOIN M_ZaiHojoKamoku AS KashiH ON KashiH.JimushoID = D.JimushoID AND KashiH.NaibuID = D.NaibuID AND KashiH.KamokuNaibuID = D.KashiKamokuNaibuID AND KashiH.HojoNaibuID = D.KashiHojoNaibuID
+          LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS KariB ON KariB.JimushoID = D.JimushoID AND KariB.NaibuID = D.NaibuID AND KariB.BumonNaibuID = D.KariBumonNaibuID
+          LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS KashiB ON KashiB.JimushoID = D.JimushoID AND KashiB.NaibuID = D.NaibuID AND KashiB.BumonNaibuID = D.KashiBumonNaibuID
+         WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0
+           AND CAST(D.SerialNumber AS nvarchar(20)) IN (SELECT S.Item FROM UF_FwkSplitText(@SerialNumber) AS S)) AS A
+     WHERE M_ZaiShiwakeDenpyo.JimushoID = A.JimushoID AND M_ZaiShiwakeDenpyo.NaibuID = A.NaibuID AND M_ZaiShiwakeDenpyo.SerialNumber = A.SerialNumber;
+SELECT A.JimushoID, A.NaibuID, A.SerialNumber, A.DeleteKbn, A.KessanKbn, A.NaibuTorihikiKbn, A.InputSortNumber, A.DenpyoNumber, A.DenpyoDate, YEAR(A.DenpyoDate) AS DenpyoYear, MONTH(A.DenpyoDate) AS DenpyoMonth, DAY(A.DenpyoDate) AS DenpyoDay, A.KariKamokuNaibuID, A.KariHojoNaibuID, A.KariBumonNaibuID, KariK.KamokuCode AS KariKamokuCode, KariH.HojoCode AS KariHojoCode, KariB.BumonCode AS KariBumonCode, A.KariKingaku, A.KariInputKbn, A.KariZeiritsuKbn, A.KariKazeiKbn, A.KariSeikyuKbn, A.KashiKamokuNaibuID, A.KashiHojoNaibuID, A.KashiBumonNaibuID, KashiK.KamokuCode AS KashiKamokuCode, KashiH.HojoCode AS KashiHojoCode, KashiB.BumonCode AS KashiBumonCode, A.KashiKingaku, A.KashiInputKbn, A.KashiZeiritsuKbn, A.KashiKazeiKbn, A.KashiSeikyuKbn, A.Kingaku, A.Tekiyo, A.KakuninMarkNaibuID, A.InputStyleKbn, A.ModeKbn, A.TokureiName, A.IsZeigakuOverWrite, A.IsZeigakuDenpyoOmit
+  FROM (SELECT D.JimushoID,
+               D.NaibuID,
+               D.SerialNumber,
+               CASE WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KariK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KariH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KariB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KariKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KariZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterKamokuCode AS nvarchar(400)), '') <> '' THEN (SELECT NK.KamokuNaibuID FROM M_ZaiKanjoKamoku AS NK WHERE NK.JimushoID = D.JimushoID AND NK.NaibuID = D.NaibuID AND NK.KamokuCode = CAST(@AfterKamokuCode AS int)) ELSE D.KariKamokuNaibuID END AS KariKamokuNaibuID,
+               CASE WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KariK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KariH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KariB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KariKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KariZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterHojoCode AS nvarchar(400)), '') <> '' THEN ISNULL((SELECT NH.HojoNaibuID FROM M_ZaiHojoKamoku AS NH WHERE NH.JimushoID = D.JimushoID AND NH.NaibuID = D.NaibuID AND NH.KamokuNaibuID = (CASE WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KariK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KariH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KariB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KariKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KariZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterKamokuCode AS nvarchar(400)), '') <> '' THEN (SELECT NK.KamokuNaibuID FROM M_ZaiKanjoKamoku AS NK WHERE NK.JimushoID = D.JimushoID AND NK.NaibuID = D.NaibuID AND NK.KamokuCode = CAST(@AfterKamokuCode AS int)) ELSE D.KariKamokuNaibuID END) AND NH.HojoCode = CAST(@AfterHojoCode AS nvarchar(20))), 0) WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KariK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KariH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KariB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KariKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KariZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterKamokuCode AS nvarchar(400)), '') <> '' THEN 0 ELSE D.KariHojoNaibuID END AS KariHojoNaibuID,
+               CASE WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KariK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KariH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KariB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KariKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KariZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterBumonCode AS nvarchar(400)), '') <> '' THEN ISNULL((SELECT NB.BumonNaibuID FROM M_CmmZaiKomonsakiBumonInfo AS NB WHERE NB.JimushoID = D.JimushoID AND NB.NaibuID = D.NaibuID AND NB.BumonCode = CAST(@AfterBumonCode AS nvarchar(20))), D.KariBumonNaibuID) ELSE D.KariBumonNaibuID END AS KariBumonNaibuID,
+               CASE WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KariK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KariH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KariB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KariKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KariZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterKazeikbn AS nvarchar(400)), '') <> '' THEN CAST(@AfterKazeikbn AS int) ELSE D.KariKazeiKbn END AS KariKazeiKbn,
+               CASE WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KariK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KariH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KariB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KariKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KariZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterZeiritsukbn AS nvarchar(400)), '') <> '' THEN CAST(@AfterZeiritsukbn AS nvarchar(2)) ELSE D.KariZeiritsuKbn END AS KariZeiritsuKbn,
+               CASE WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KashiK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KashiH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KashiB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KashiKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KashiZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterKamokuCode AS nvarchar(400)), '') <> '' THEN (SELECT NK.KamokuNaibuID FROM M_ZaiKanjoKamoku AS NK WHERE NK.JimushoID = D.JimushoID AND NK.NaibuID = D.NaibuID AND NK.KamokuCode = CAST(@AfterKamokuCode AS int)) ELSE D.KashiKamokuNaibuID END AS KashiKamokuNaibuID,
+               CASE WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KashiK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KashiH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KashiB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KashiKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KashiZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterHojoCode AS nvarchar(400)), '') <> '' THEN ISNULL((SELECT NH.HojoNaibuID FROM M_ZaiHojoKamoku AS NH WHERE NH.JimushoID = D.JimushoID AND NH.NaibuID = D.NaibuID AND NH.KamokuNaibuID = (CASE WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KashiK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KashiH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KashiB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KashiKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KashiZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterKamokuCode AS nvarchar(400)), '') <> '' THEN (SELECT NK.KamokuNaibuID FROM M_ZaiKanjoKamoku AS NK WHERE NK.JimushoID = D.JimushoID AND NK.NaibuID = D.NaibuID AND NK.KamokuCode = CAST(@AfterKamokuCode AS int)) ELSE D.KashiKamokuNaibuID END) AND NH.HojoCode = CAST(@AfterHojoCode AS nvarchar(20))), 0) WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KashiK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KashiH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KashiB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KashiKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KashiZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterKamokuCode AS nvarchar(400)), '') <> '' THEN 0 ELSE D.KashiHojoNaibuID END AS KashiHojoNaibuID,
+               CASE WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KashiK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KashiH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KashiB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KashiKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KashiZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterBumonCode AS nvarchar(400)), '') <> '' THEN ISNULL((SELECT NB.BumonNaibuID FROM M_CmmZaiKomonsakiBumonInfo AS NB WHERE NB.JimushoID = D.JimushoID AND NB.NaibuID = D.NaibuID AND NB.BumonCode = CAST(@AfterBumonCode AS nvarchar(20))), D.KashiBumonNaibuID) ELSE D.KashiBumonNaibuID END AS KashiBumonNaibuID,
+               CASE WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KashiK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KashiH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KashiB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KashiKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KashiZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterKazeikbn AS nvarchar(400)), '') <> '' THEN CAST(@AfterKazeikbn AS int) ELSE D.KashiKazeiKbn END AS KashiKazeiKbn,
+               CASE WHEN (NOT (ISNULL(CAST(@BeforeKamokuCode AS nvarchar(400)), '') <> '') OR KashiK.KamokuCode = CAST(@BeforeKamokuCode AS int)) AND (NOT (ISNULL(CAST(@BeforeHojoCode AS nvarchar(400)), '') <> '') OR KashiH.HojoCode = CAST(@BeforeHojoCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeBumonCode AS nvarchar(400)), '') <> '') OR KashiB.BumonCode = CAST(@BeforeBumonCode AS nvarchar(20))) AND (NOT (ISNULL(CAST(@BeforeKazeikbn AS nvarchar(400)), '') <> '') OR D.KashiKazeiKbn = CAST(@BeforeKazeikbn AS int)) AND (NOT (ISNULL(CAST(@BeforeZeiritsukbn AS nvarchar(400)), '') <> '') OR D.KashiZeiritsuKbn = CAST(@BeforeZeiritsukbn AS nvarchar(2))) AND ISNULL(CAST(@AfterZeiritsukbn AS nvarchar(400)), '') <> '' THEN CAST(@AfterZeiritsukbn AS nvarchar(2)) ELSE D.KashiZeiritsuKbn END AS KashiZeiritsuKbn,
+               CASE WHEN ISNULL(CAST(@AfterKingaku AS nvarchar(400)), '') <> '' AND (NOT (ISNULL(CAST(@BeforeKingaku AS nvarchar(400)), '') <> '') OR D.Kingaku = CAST(@BeforeKingaku AS decimal(15,0))) THEN CAST(@AfterKingaku AS decimal(15,0)) ELSE D.Kingaku END AS Kingaku,
+               CASE WHEN ISNULL(CAST(@BeforeTekiyo AS nvarchar(400)), '') <> '' THEN REPLACE(ISNULL(D.Tekiyo, ''), CAST(@BeforeTekiyo AS nvarchar(400)), ISNULL(CAST(@AfterTekiyo AS nvarchar(400)), '')) WHEN ISNULL(CAST(@AfterTekiyo AS nvarchar(400)), '') <> '' THEN CAST(@AfterTekiyo AS nvarchar(400)) ELSE D.Tekiyo END AS Tekiyo,
+               CASE WHEN ISNULL(CAST(@AfterHi AS nvarchar(400)), '') <> '' AND (NOT (ISNULL(CAST(@BeforeHi AS nvarchar(400)), '') <> '') OR DAY(D.DenpyoDate) = CAST(@BeforeHi AS int)) THEN DATEADD(day, CAST(@AfterHi AS int) - DAY(D.DenpyoDate), CAST(D.DenpyoDate AS datetime)) ELSE CAST(D.DenpyoDate AS datetime) END AS DenpyoDate,
+               CASE WHEN ISNULL(CAST(@AfterKessankbn AS nvarchar(400)), '') <> '' THEN CAST(@AfterKessankbn AS nvarchar(2)) ELSE D.KessanKbn END AS KessanKbn,
+               D.DeleteKbn,
+               D.NaibuTorihikiKbn,
+               D.InputSortNumber,
+               D.DenpyoNumber,
+               D.KariKingaku,
+               D.KariInputKbn,
+               D.KariSeikyuKbn,
+               D.KashiKingaku,
+               D.KashiInputKbn,
+               D.KashiSeikyuKbn,
+               D.KakuninMarkNaibuID,
+               D.InputStyleKbn,
+               D.ModeKbn,
+               D.TokureiName,
+               D.IsZeigakuOverWrite,
+               D.IsZeigakuDenpyoOmit
+          FROM M_ZaiShiwakeDenpyo AS D
+          LEFT JOIN M_ZaiKanjoKamoku AS KariK ON KariK.JimushoID = D.JimushoID AND KariK.NaibuID = D.NaibuID AND KariK.KamokuNaibuID = D.KariKamokuNaibuID
+          LEFT JOIN M_ZaiKanjoKamoku AS KashiK ON KashiK.JimushoID = D.JimushoID AND KashiK.NaibuID = D.NaibuID AND KashiK.KamokuNaibuID = D.KashiKamokuNaibuID
+          LEFT JOIN M_ZaiHojoKamoku AS KariH ON KariH.JimushoID = D.JimushoID AND KariH.NaibuID = D.NaibuID AND KariH.KamokuNaibuID = D.KariKamokuNaibuID AND KariH.HojoNaibuID = D.KariHojoNaibuID
+          LEFT JOIN M_ZaiHojoKamoku AS KashiH ON KashiH.JimushoID = D.JimushoID AND KashiH.NaibuID = D.NaibuID AND KashiH.KamokuNaibuID = D.KashiKamokuNaibuID AND KashiH.HojoNaibuID = D.KashiHojoNaibuID
+          LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS KariB ON KariB.JimushoID = D.JimushoID AND KariB.NaibuID = D.NaibuID AND KariB.BumonNaibuID = D.KariBumonNaibuID
+          LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS KashiB ON KashiB.JimushoID = D.JimushoID AND KashiB.NaibuID = D.NaibuID AND KashiB.BumonNaibuID = D.KashiBumonNaibuID
+         WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0
+           AND CAST(D.SerialNumber AS nvarchar(20)) IN (SELECT S.Item FROM UF_FwkSplitText(@SerialNumber) AS S)) AS A
+  LEFT JOIN M_ZaiKanjoKamoku AS KariK ON KariK.JimushoID = A.JimushoID AND KariK.NaibuID = A.NaibuID AND KariK.KamokuNaibuID = A.KariKamokuNaibuID
+  LEFT JOIN M_ZaiKanjoKamoku AS KashiK ON KashiK.JimushoID = A.JimushoID AND KashiK.NaibuID = A.NaibuID AND KashiK.KamokuNaibuID = A.KashiKamokuNaibuID
+  LEFT JOIN M_ZaiHojoKamoku AS KariH ON KariH.JimushoID = A.JimushoID AND KariH.NaibuID = A.NaibuID AND KariH.KamokuNaibuID = A.KariKamokuNaibuID AND KariH.HojoNaibuID = A.KariHojoNaibuID
+  LEFT JOIN M_ZaiHojoKamoku AS KashiH ON KashiH.JimushoID = A.JimushoID AND KashiH.NaibuID = A.NaibuID AND KashiH.KamokuNaibuID = A.KashiKamokuNaibuID AND KashiH.HojoNaibuID = A.KashiHojoNaibuID
+  LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS KariB ON KariB.JimushoID = A.JimushoID AND KariB.NaibuID = A.NaibuID AND KariB.BumonNaibuID = A.KariBumonNaibuID
+  LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS KashiB ON KashiB.JimushoID = A.JimushoID AND KashiB.NaibuID = A.NaibuID AND KashiB.BumonNaibuID = A.KashiBumonNaibuID
+ ORDER BY A.DenpyoDate, A.InputSortNumber, A.SerialNumber;
+GO
+
+
+-- UP_ZaiSpHonshitenMerge: merges the journals of the branch clients (@MergeNaibuID, a comma-separated list of NaibuIDs of the
+-- office) into the client: each live voucher of a branch dated in the months @FromMonth-@ToMonth of the client's year @KiKbn
+-- (UF_ZaiFwGetTsukiInfo of the client; month 13 the settlement vouchers) is added to the client's journal with the next
+-- serial numbers, its accounts, sub-accounts and departments taken by code (KamokuCode, HojoCode, BumonCode) among the
+-- client's own; a voucher with an account the client lacks is left out, and so are internal transactions
+-- (NaibuTorihikiKbn 1) when @NaibuTorihikiKbn is 1. The voucher numbers are kept, or cleared to 0 when @IsDenpyoNoReset is
+-- 1. When @ZenkiIzenZandakaKbn is 1 the branches' opening balances of the year (M_ZaiKamokuZandaka.KishuZandaka, KiKbn '1')
+-- are added to the client's by account code. Written by @UserID.
+CREATE PROCEDURE UP_ZaiSpHonshitenMerge
+    @JimushoID nvarchar(20),
+    @NaibuID int,
+    @UserID nvarchar(20),
+    @KiKbn int,
+    @FromMonth int,
+    @ToMonth int,
+    @ZenkiIzenZandakaKbn bit,
+    @NaibuTorihikiKbn bit,
+    @MergeNaibuID nvarchar(max),
+    @IsDenpyoNoReset bit
+AS
+INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DenpyoNumber, KariKamokuNaibuID, KariHojoNaibuID, KariBumonNaibuID,
+                                KashiKamokuNaibuID, KashiHojoNaibuID, KashiBumonNaibuID, DeleteKbn, KessanKbn, NaibuTorihikiKbn, InputSortNumber, DenpyoDate, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, InputStyleKbn, ModeKbn, TokureiName, IsZeigakuOverWrite, IsZeigakuDenpyoOmit, LastUpdateUserID, LastUpdateTime)
+SELECT @JimushoID, @NaibuID,
+       (SELECT ISNULL(MAX(X.SerialNumber), 0) FROM M_ZaiShiwakeDenpyo AS X WHERE X.JimushoID = @JimushoID AND X.NaibuID = @NaibuID)
+         + ROW_NUMBER() OVER (ORDER BY CAST(D.DenpyoDate AS datetime), D.NaibuID, D.InputSortNumber, D.SerialNumber),
+       CASE WHEN CAST(@IsDenpyoNoReset AS int) = 1 THEN 0 ELSE D.DenpyoNumber END,
+       KariK.KamokuNaibuID, ISNULL(KariH.HojoNaibuID, 0), ISNULL(KariB.BumonNaibuID, 0),
+       KashiK.KamokuNaibuID, ISNULL(KashiH.HojoNaibuID, 0), ISNULL(KashiB.BumonNaibuID, 0),
+       D.DeleteKbn, D.KessanKbn, D.NaibuTorihikiKbn, D.InputSortNumber, D.DenpyoDate, D.KariKingaku, D.KariHasseigaku, D.KariKariUkeShohizei, D.KariKariBaraiShohizei, D.KariInputKbn, D.KariZeiritsuKbn, D.KariKazeiKbn, D.KariSeikyuKbn, D.KashiKingaku, D.KashiHasseigaku, D.KashiKariUkeShohizei, D.KashiKariBaraiShohizei, D.KashiInputKbn, D.KashiZeiritsuKbn, D.KashiKazeiKbn, D.KashiSeikyuKbn, D.Kingaku, D.Tekiyo, D.InputStyleKbn, D.ModeKbn, D.TokureiName, D.IsZeigakuOverWrite, D.IsZeigakuDenpyoOmit, @UserID, GETDATE()
+  FROM M_ZaiShiwakeDenpyo AS D
+  JOIN UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS T
+    ON T.KiKbn = CAST(@KiKbn AS int) AND T.Tsukisu BETWEEN @FromMonth AND @ToMonth
+   AND CAST(D.DenpyoDate AS datetime) BETWEEN T.KikanFrom AND T.KikanTo
+   AND ((T.Tsukisu = 13 AND D.KessanKbn = '2') OR (T.Tsukisu <> 13 AND ISNULL(D.KessanKbn, '0') <> '2'))
+  JOIN M_ZaiKanjoKamoku AS SKariK ON SKariK.JimushoID = D.JimushoID AND SKariK.NaibuID = D.NaibuID AND SKariK.KamokuNaibuID = D.KariKamokuNaibuID
+  JOIN M_ZaiKanjoKamoku AS SKashiK ON SKashiK.JimushoID = D.JimushoID AND SKashiK.NaibuID = D.NaibuID AND SKashiK.KamokuNaibuID = D.KashiKamokuNaibuID
+  JOIN M_ZaiKanjoKamoku AS KariK ON KariK.JimushoID = @JimushoID AND KariK.NaibuID = @NaibuID AND KariK.KamokuCode = SKariK.KamokuCode
+  JOIN M_ZaiKanjoKamoku AS KashiK ON KashiK.JimushoID = @JimushoID AND KashiK.NaibuID = @NaibuID AND KashiK.KamokuCode = SKashiK.KamokuCode
+  LEFT JOIN M_ZaiHojoKamoku AS SKariH ON SKariH.JimushoID = D.JimushoID AND SKariH.NaibuID = D.NaibuID AND SKariH.KamokuNaibuID = D.KariKamokuNaibuID AND SKariH.HojoNaibuID = D.KariHojoNaibuID
+  LEFT JOIN M_ZaiHojoKamoku AS KariH ON KariH.JimushoID = @JimushoID AND KariH.NaibuID = @NaibuID AND KariH.KamokuNaibuID = KariK.KamokuNaibuID AND KariH.HojoCode = SKariH.HojoCode
+  LEFT JOIN M_ZaiHojoKamoku AS SKashiH ON SKashiH.JimushoID = D.JimushoID AND SKashiH.NaibuID = D.NaibuID AND SKashiH.KamokuNaibuID = D.KashiKamokuNaibuID AND SKashiH.HojoNaibuID = D.KashiHojoNaibuID
+  LEFT JOIN M_ZaiHojoKamoku AS KashiH ON KashiH.JimushoID = @JimushoID AND KashiH.NaibuID = @NaibuID AND KashiH.KamokuNaibuID = KashiK.KamokuNaibuID AND KashiH.HojoCode = SKashiH.HojoCode
+  LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS SKariB ON SKariB.JimushoID = D.JimushoID AND SKariB.NaibuID = D.NaibuID AND SKariB.BumonNaibuID = D.KariBumonNaibuID
+  LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS KariB ON KariB.JimushoID = @JimushoID AND KariB.NaibuID = @NaibuID AND KariB.BumonCode = SKariB.BumonCode
+  LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS SKashiB ON SKashiB.JimushoID = D.JimushoID AND SKashiB.NaibuID = D.NaibuID AND SKashiB.BumonNaibuID = D.KashiBumonNaibuID
+  LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS KashiB ON KashiB.JimushoID = @JimushoID AND KashiB.NaibuID = @NaibuID AND KashiB.BumonCode = SKashiB.BumonCode
+ WHERE D.JimushoID = @JimushoID AND D.DeleteKbn = 0
+   AND CAST(D.NaibuID AS nvarchar(20)) IN (SELECT S.Item FROM UF_FwkSplitText(@MergeNaibuID) AS S) AND D.NaibuID <> @NaibuID
+   AND (CAST(@NaibuTorihikiKbn AS int) = 0 OR ISNULL(D.NaibuTorihikiKbn, 0) = 0);
+IF @ZenkiIzenZandakaKbn = 1
+    UPDATE M_ZaiKamokuZandaka
+       SET KishuZandaka = ISNULL(KishuZandaka, 0)
+                          + ISNULL((SELECT SUM(ISNULL(SZ.KishuZandaka, 0))
+                                      FROM M_ZaiKamokuZandaka AS SZ
+                                      JOIN M_ZaiKanjoKamoku AS SK ON SK.JimushoID = SZ.JimushoID AND SK.NaibuID = SZ.NaibuID AND SK.KamokuNaibuID = SZ.KamokuNaibuID
+                                      JOIN M_ZaiKanjoKamoku AS K ON K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID AND K.KamokuCode = SK.KamokuCode
+                                     WHERE SZ.JimushoID = @JimushoID AND SZ.KiKbn = '1' AND K.KamokuNaibuID = M_ZaiKamokuZandaka.KamokuNaibuID
+                                       AND CAST(SZ.NaibuID AS nvarchar(20)) IN (SELECT S.Item FROM UF_FwkSplitText(@MergeNaibuID) AS S) AND SZ.NaibuID <> @NaibuID), 0),
+           LastUpdateUserID = @UserID, LastUpdateTime = GETDATE()
+     WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND KiKbn = '1';
+GO
+
+
+-- UP_ZaiFw2DenpyoSearch: the voucher search, in the columns of C_ZaiShiwakeSearchKekkaInfo (the voucher's columns, and the
+-- codes and names of the accounts, sub-accounts, departments, tax categories and rates of both sides). Conditions, each left
+-- out when not given (0, -1, '' or NULL): the dates @DenpyoDateYear/Month/DayFrom-To (month 13, the settlement month, on the
+-- dates of month 12); the debit and the credit account (and sub-account) code ranges, joined by @KariRonriKbn ('0' or, '1'
+-- and) when both are given; settlement vouchers (@KessanShiwakeKbn '0' with, '1' without, '2' only them); the voucher number
+-- and amount ranges; up to three words of the text (escaped by the DAC for LIKE as [[], [%], [_]; @TekiyoRonriKbn '0' any,
+-- '1' all); the department code range on the debit side (@BumonKariKashiKbn '1'), the credit side ('2') or either; the
+-- tax category range (@KazeiKbnFrom-To, sides by
+-- @KazeiKariKashiKbn as for departments); deleted vouchers (@DeleteKbn '0' live, '1' deleted). Ordered by date and entry
+-- order (@SortNumberKbn '0') or by voucher number ('1'). The input kind, rate, billing, check mark, note, import, internal
+-- transaction, special-case and 30,000-yen conditions and the tax-voucher switches are taken and not used.
+CREATE PROCEDURE UP_ZaiFw2DenpyoSearch
+    @JimushoID nvarchar(20), @NaibuID int, @IsZeinukiOmitSeparate bit, @ZeiDenpyoKbn bit, @SortNumberKbn nvarchar(2), @SearchJyokenKbn bit,
+    @DenpyoDateYearFrom int, @DenpyoDateMonthFrom int, @DenpyoDateDayFrom int, @DenpyoDateYearTo int, @DenpyoDateMonthTo int, @DenpyoDateDayTo int,
+    @KariKamokuCodeFrom int, @KariHojoCodeFrom nvarchar(20), @KariKamokuCodeTo int, @KariHojoCodeTo nvarchar(20), @KariRonriKbn nvarchar(2),
+    @KashiKamokuCodeFrom int, @KashiHojoCodeFrom nvarchar(20), @KashiKamokuCodeTo int, @KashiHojoCodeTo nvarchar(20), @KessanShiwakeKbn nvarchar(2),
+    @DenpyoNumberFrom int, @DenpyoNumberTo int, @KingakuFrom decimal(15,0), @KingakuTo decimal(15,0),
+    @Tekiyo1 nvarchar(400), @Tekiyo2 nvarchar(400), @Tekiyo3 nvarchar(400), @TekiyoRonriKbn nvarchar(2),
+    @BumonKariKashiKbn nvarchar(2), @BumonCodeFrom nvarchar(20), @BumonCodeTo nvarchar(20),
+    @InputKariKashiKbn nvarchar(2), @InputMatchKbn nvarchar(2), @InputKbn nvarchar(2),
+    @ZeiritsuKariKashiKbn nvarchar(2), @ZeiritsuMatchKbn nvarchar(2), @ZeiritsuKbn nvarchar(2),
+    @KazeiKariKashiKbn nvarchar(2), @KazeiMatchKbn nvarchar(2), @KazeiKbnFrom int, @KazeiKbnTo int,
+    @SeikyuKariKashiKbn nvarchar(2), @SeikyuMatchKbn nvarchar(2), @SeikyuKbn nvarchar(2), @ZeikomiSanmanKbn int, @ImportShiwake int,
+    @KakuninMarkNaibuID int, @FusenColorKbn nvarchar(2), @FusenText nvarchar(100), @NaibuTorihikiKbn nvarchar(2), @DeleteKbn nvarchar(2),
+    @TokureiName nvarchar(100) = NULL
+AS
+SELECT D.JimushoID, D.NaibuID, D.SerialNumber, D.DeleteKbn, D.KessanKbn, D.NaibuTorihikiKbn, D.InputSortNumber, D.DenpyoNumber, D.DenpyoDate, D.KariKamokuNaibuID, D.KariHojoNaibuID, D.KariBumonNaibuID, D.KariKingaku, D.KariHasseigaku, D.KariKariUkeShohizei, D.KariKariBaraiShohizei, D.KariInputKbn, D.KariZeiritsuKbn, D.KariKazeiKbn, D.KariSeikyuKbn, D.KashiKamokuNaibuID, D.KashiHojoNaibuID, D.KashiBumonNaibuID, D.KashiKingaku, D.KashiHasseigaku, D.KashiKariUkeShohizei, D.KashiKariBaraiShohizei, D.KashiInputKbn, D.KashiZeiritsuKbn, D.KashiKazeiKbn, D.KashiSeikyuKbn, D.Kingaku, D.Tekiyo, D.KakuninMarkNaibuID, D.InputStyleKbn, D.ModeKbn, D.RowVersion, D.LastUpdateUserID, D.LastUpdateTime, D.TokureiName, D.IsZeigakuOverWrite, D.IsZeigakuDenpyoOmit,
+       KariK.KamokuCode AS KariKamokuCode,
+       KariK.KamokuName AS KariKamokuName,
+       KariK.HyojiName AS KariHyojiName,
+       KariK.HojoShiyoKbn AS KariHojoShiyoKbn,
+       KariH.HojoCode AS KariHojoCode,
+       KariH.HojoName AS KariHojoName,
+       KariH.HyojiName AS KariHojoHyojiName,
+       KariB.BumonCode AS KariBumonCode,
+       KariB.BumonName AS KariBumonName,
+       KariC.HyojiName1 AS KariKazeiKbnName1,
+       KariC.HyojiName2 AS KariKazeiKbnName2,
+       KariC.HyojiName3 AS KariKazeiKbnName3,
+       KariZ.Zeiritsu AS KariZeiritsu,
+       KariZ.ZeiritsuName AS KariZeiritsuName,
+       KashiK.KamokuCode AS KashiKamokuCode,
+       KashiK.KamokuName AS KashiKamokuName,
+       KashiK.HyojiName AS KashiHyojiName,
+       KashiK.HojoShiyoKbn AS KashiHojoShiyoKbn,
+       KashiH.HojoCode AS KashiHojoCode,
+       KashiH.HojoName AS KashiHojoName,
+       KashiH.HyojiName AS KashiHojoHyojiName,
+       KashiB.BumonCode AS KashiBumonCode,
+       KashiB.BumonName AS KashiBumonName,
+       KashiC.HyojiName1 AS KashiKazeiKbnName1,
+       KashiC.HyojiName2 AS KashiKazeiKbnName2,
+       KashiC.HyojiName3 AS KashiKazeiKbnName3,
+       KashiZ.Zeiritsu AS KashiZeiritsu,
+       KashiZ.ZeiritsuName AS KashiZeiritsuName
+  FROM M_ZaiShiwakeDenpyo AS D
+  LEFT JOIN M_ZaiKanjoKamoku AS KariK ON KariK.JimushoID = D.JimushoID AND KariK.NaibuID = D.NaibuID AND KariK.KamokuNaibuID = D.KariKamokuNaibuID
+  LEFT JOIN M_ZaiHojoKamoku AS KariH ON KariH.JimushoID = D.JimushoID AND KariH.NaibuID = D.NaibuID AND KariH.KamokuNaibuID = D.KariKamokuNaibuID AND KariH.HojoNaibuID = D.KariHojoNaibuID
+  LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS KariB ON KariB.JimushoID = D.JimushoID AND KariB.NaibuID = D.NaibuID AND KariB.BumonNaibuID = D.KariBumonNaibuID
+  LEFT JOIN M_ZaiKazeiKbn AS KariC ON KariC.JimushoID = D.JimushoID AND KariC.NaibuID = D.NaibuID AND KariC.KazeiKbn = D.KariKazeiKbn
+  LEFT JOIN M_ZaiZeiritsu AS KariZ ON KariZ.JimushoID = D.JimushoID AND KariZ.ZeiritsuKbn = D.KariZeiritsuKbn AND CAST(D.DenpyoDate AS datetime) BETWEEN KariZ.ZeiritsuTekiyoKikanFrom AND KariZ.ZeiritsuTekiyoKikanTo
+  LEFT JOIN M_ZaiKanjoKamoku AS KashiK ON KashiK.JimushoID = D.JimushoID AND KashiK.NaibuID = D.NaibuID AND KashiK.KamokuNaibuID = D.KashiKamokuNaibuID
+  LEFT JOIN M_ZaiHojoKamoku AS KashiH ON KashiH.JimushoID = D.JimushoID AND KashiH.NaibuID = D.NaibuID AND KashiH.KamokuNaibuID = D.KashiKamokuNaibuID AND KashiH.HojoNaibuID = D.KashiHojoNaibuID
+  LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS KashiB ON KashiB.JimushoID = D.JimushoID AND KashiB.NaibuID = D.NaibuID AND KashiB.BumonNaibuID = D.KashiBumonNaibuID
+  LEFT JOIN M_ZaiKazeiKbn AS KashiC ON KashiC.JimushoID = D.JimushoID AND KashiC.NaibuID = D.NaibuID AND KashiC.KazeiKbn = D.KashiKazeiKbn
+  LEFT JOIN M_ZaiZeiritsu AS KashiZ ON KashiZ.JimushoID = D.JimushoID AND KashiZ.ZeiritsuKbn = D.KashiZeiritsuKbn AND CAST(D.DenpyoDate AS datetime) BETWEEN KashiZ.ZeiritsuTekiyoKikanFrom AND KashiZ.ZeiritsuTekiyoKikanTo
+ WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID
+   AND (ISNULL(@DeleteKbn, '') NOT IN ('0', '1') OR D.DeleteKbn = CAST(@DeleteKbn AS int))
+   AND (ISNULL(@DenpyoDateYearFrom, 0) = 0 OR CAST(D.DenpyoDate AS datetime) >= DATEADD(day, @DenpyoDateDayFrom - 1, DATEADD(month, CASE WHEN @DenpyoDateMonthFrom > 12 THEN 12 ELSE @DenpyoDateMonthFrom END - 1, DATEADD(year, @DenpyoDateYearFrom - 1900, CAST('1900-01-01' AS datetime)))))
+   AND (ISNULL(@DenpyoDateYearTo, 0) = 0 OR CAST(D.DenpyoDate AS datetime) <= DATEADD(day, @DenpyoDateDayTo - 1, DATEADD(month, CASE WHEN @DenpyoDateMonthTo > 12 THEN 12 ELSE @DenpyoDateMonthTo END - 1, DATEADD(year, @DenpyoDateYearTo - 1900, CAST('1900-01-01' AS datetime)))))
+   AND ((NOT (@KariKamokuCodeFrom <> 0 OR @KariKamokuCodeTo <> 0) AND NOT (@KashiKamokuCodeFrom <> 0 OR @KashiKamokuCodeTo <> 0)) OR ((@KariKamokuCodeFrom <> 0 OR @KariKamokuCodeTo <> 0) AND NOT (@KashiKamokuCodeFrom <> 0 OR @KashiKamokuCodeTo <> 0) AND ((@KariKamokuCodeFrom = 0 OR KariK.KamokuCode > @KariKamokuCodeFrom OR (KariK.KamokuCode = @KariKamokuCodeFrom AND (ISNULL(@KariHojoCodeFrom, '') = '' OR KariH.HojoCode >= @KariHojoCodeFrom))) AND (@KariKamokuCodeTo = 0 OR KariK.KamokuCode < @KariKamokuCodeTo OR (KariK.KamokuCode = @KariKamokuCodeTo AND (ISNULL(@KariHojoCodeTo, '') = '' OR KariH.HojoCode <= @KariHojoCodeTo))))) OR ((@KashiKamokuCodeFrom <> 0 OR @KashiKamokuCodeTo <> 0) AND NOT (@KariKamokuCodeFrom <> 0 OR @KariKamokuCodeTo <> 0) AND ((@KashiKamokuCodeFrom = 0 OR KashiK.KamokuCode > @KashiKamokuCodeFrom OR (KashiK.KamokuCode = @KashiKamokuCodeFrom AND (ISNULL(@KashiHojoCodeFrom, '') = '' OR KashiH.HojoCode >= @KashiHojoCodeFrom))) AND (@KashiKamokuCodeTo = 0 OR KashiK.KamokuCode < @KashiKamokuCodeTo OR (KashiK.KamokuCode = @KashiKamokuCodeTo AND (ISNULL(@KashiHojoCodeTo, '') = '' OR KashiH.HojoCode <= @KashiHojoCodeTo)))))
+        OR ((@KariKamokuCodeFrom <> 0 OR @KariKamokuCodeTo <> 0) AND (@KashiKamokuCodeFrom <> 0 OR @KashiKamokuCodeTo <> 0) AND ((@KariRonriKbn = '1' AND ((@KariKamokuCodeFrom = 0 OR KariK.KamokuCode > @KariKamokuCodeFrom OR (KariK.KamokuCode = @KariKamokuCodeFrom AND (ISNULL(@KariHojoCodeFrom, '') = '' OR KariH.HojoCode >= @KariHojoCodeFrom))) AND (@KariKamokuCodeTo = 0 OR KariK.KamokuCode < @KariKamokuCodeTo OR (KariK.KamokuCode = @KariKamokuCodeTo AND (ISNULL(@KariHojoCodeTo, '') = '' OR KariH.HojoCode <= @KariHojoCodeTo)))) AND ((@KashiKamokuCodeFrom = 0 OR KashiK.KamokuCode > @KashiKamokuCodeFrom OR (KashiK.KamokuCode = @KashiKamokuCodeFrom AND (ISNULL(@KashiHojoCodeFrom, '') = '' OR KashiH.HojoCode >= @KashiHojoCodeFrom))) AND (@KashiKamokuCodeTo = 0 OR KashiK.KamokuCode < @KashiKamokuCodeTo OR (KashiK.KamokuCode = @KashiKamokuCodeTo AND (ISNULL(@KashiHojoCodeTo, '') = '' OR KashiH.HojoCode <= @KashiHojoCodeTo))))) OR (ISNULL(@KariRonriKbn, '0') <> '1' AND (((@KariKamokuCodeFrom = 0 OR KariK.KamokuCode > @KariKamokuCodeFrom OR (KariK.KamokuCode = @KariKamokuCodeFrom AND (ISNULL(@KariHojoCodeFrom, '') = '' OR KariH.HojoCode >= @KariHojoCodeFrom))) AND (@KariKamokuCodeTo = 0 OR KariK.KamokuCode < @KariKamokuCodeTo OR (KariK.KamokuCode = @KariKamokuCodeTo AND (ISNULL(@KariHojoCodeTo, '') = '' OR KariH.HojoCode <= @KariHojoCodeTo)))) OR ((@KashiKamokuCodeFrom = 0 OR KashiK.KamokuCode > @KashiKamokuCodeFrom OR (KashiK.KamokuCode = @KashiKamokuCodeFrom AND (ISNULL(@KashiHojoCodeFrom, '') = '' OR KashiH.HojoCode >= @KashiHojoCodeFrom))) AND (@KashiKamokuCodeTo = 0 OR KashiK.KamokuCode < @KashiKamokuCodeTo OR (KashiK.KamokuCode = @KashiKamokuCodeTo AND (ISNULL(@KashiHojoCodeTo, '') = '' OR KashiH.HojoCode <= @KashiHojoCodeTo)))))))))
+   AND (ISNULL(@KessanShiwakeKbn, '0') = '0' OR (@KessanShiwakeKbn = '1' AND ISNULL(D.KessanKbn, '0') <> '2') OR (@KessanShiwakeKbn = '2' AND D.KessanKbn = '2'))
+   AND (ISNULL(@DenpyoNumberFrom, 0) = 0 OR D.DenpyoNumber >= @DenpyoNumberFrom)
+   AND (ISNULL(@DenpyoNumberTo, 0) = 0 OR D.DenpyoNumber <= @DenpyoNumberTo)
+   AND (@KingakuFrom IS NULL OR D.Kingaku >= @KingakuFrom)
+   AND (@KingakuTo IS NULL OR D.Kingaku <= @KingakuTo)
+   AND ((NOT ISNULL(@Tekiyo1, '') <> '' AND NOT ISNULL(@Tekiyo2, '') <> '' AND NOT ISNULL(@Tekiyo3, '') <> '')
+        OR (@TekiyoRonriKbn = '1' AND (NOT ISNULL(@Tekiyo1, '') <> '' OR CHARINDEX(REPLACE(REPLACE(REPLACE(@Tekiyo1, '[[]', '['), '[%]', '%'), '[_]', '_'), ISNULL(D.Tekiyo, '')) > 0) AND (NOT ISNULL(@Tekiyo2, '') <> '' OR CHARINDEX(REPLACE(REPLACE(REPLACE(@Tekiyo2, '[[]', '['), '[%]', '%'), '[_]', '_'), ISNULL(D.Tekiyo, '')) > 0) AND (NOT ISNULL(@Tekiyo3, '') <> '' OR CHARINDEX(REPLACE(REPLACE(REPLACE(@Tekiyo3, '[[]', '['), '[%]', '%'), '[_]', '_'), ISNULL(D.Tekiyo, '')) > 0))
+        OR (ISNULL(@TekiyoRonriKbn, '0') <> '1' AND ((ISNULL(@Tekiyo1, '') <> '' AND CHARINDEX(REPLACE(REPLACE(REPLACE(@Tekiyo1, '[[]', '['), '[%]', '%'), '[_]', '_'), ISNULL(D.Tekiyo, '')) > 0) OR (ISNULL(@Tekiyo2, '') <> '' AND CHARINDEX(REPLACE(REPLACE(REPLACE(@Tekiyo2, '[[]', '['), '[%]', '%'), '[_]', '_'), ISNULL(D.Tekiyo, '')) > 0) OR (ISNULL(@Tekiyo3, '') <> '' AND CHARINDEX(REPLACE(REPLACE(REPLACE(@Tekiyo3, '[[]', '['), '[%]', '%'), '[_]', '_'), ISNULL(D.Tekiyo, '')) > 0))))
+   AND ((ISNULL(@BumonCodeFrom, '') = '' AND ISNULL(@BumonCodeTo, '') = '')
+        OR (@BumonKariKashiKbn = '1' AND ((ISNULL(@BumonCodeFrom, '') = '' OR KariB.BumonCode >= @BumonCodeFrom) AND (ISNULL(@BumonCodeTo, '') = '' OR KariB.BumonCode <= @BumonCodeTo) AND KariB.BumonNaibuID IS NOT NULL)) OR (@BumonKariKashiKbn = '2' AND ((ISNULL(@BumonCodeFrom, '') = '' OR KashiB.BumonCode >= @BumonCodeFrom) AND (ISNULL(@BumonCodeTo, '') = '' OR KashiB.BumonCode <= @BumonCodeTo) AND KashiB.BumonNaibuID IS NOT NULL))
+        OR (ISNULL(@BumonKariKashiKbn, '0') NOT IN ('1', '2') AND (((ISNULL(@BumonCodeFrom, '') = '' OR KariB.BumonCode >= @BumonCodeFrom) AND (ISNULL(@BumonCodeTo, '') = '' OR KariB.BumonCode <= @BumonCodeTo) AND KariB.BumonNaibuID IS NOT NULL) OR ((ISNULL(@BumonCodeFrom, '') = '' OR KashiB.BumonCode >= @BumonCodeFrom) AND (ISNULL(@BumonCodeTo, '') = '' OR KashiB.BumonCode <= @BumonCodeTo) AND KashiB.BumonNaibuID IS NOT NULL))))
+   AND ((@KazeiKbnFrom < 0 AND @KazeiKbnTo < 0)
+        OR (@KazeiKariKashiKbn = '1' AND (D.KariKazeiKbn BETWEEN CASE WHEN @KazeiKbnFrom < 0 THEN 0 ELSE @KazeiKbnFrom END AND CASE WHEN @KazeiKbnTo < 0 THEN 999 ELSE @KazeiKbnTo END)) OR (@KazeiKariKashiKbn = '2' AND (D.KashiKazeiKbn BETWEEN CASE WHEN @KazeiKbnFrom < 0 THEN 0 ELSE @KazeiKbnFrom END AND CASE WHEN @KazeiKbnTo < 0 THEN 999 ELSE @KazeiKbnTo END))
+        OR (ISNULL(@KazeiKariKashiKbn, '0') NOT IN ('1', '2') AND ((D.KariKazeiKbn BETWEEN CASE WHEN @KazeiKbnFrom < 0 THEN 0 ELSE @KazeiKbnFrom END AND CASE WHEN @KazeiKbnTo < 0 THEN 999 ELSE @KazeiKbnTo END) OR (D.KashiKazeiKbn BETWEEN CASE WHEN @KazeiKbnFrom < 0 THEN 0 ELSE @KazeiKbnFrom END AND CASE WHEN @KazeiKbnTo < 0 THEN 999 ELSE @KazeiKbnTo END))))
+ ORDER BY CASE WHEN @SortNumberKbn = '1' THEN D.DenpyoNumber ELSE 0 END, CAST(D.DenpyoDate AS datetime), D.InputSortNumber, D.SerialNumber
+GO
+
+
+-- UP_ZaiGtGetMotochoData: the ledger of the months @FromTsuki-@ToTsuki of the year @KiKbn (UF_ZaiFwGetTsukiInfo; month 13
+-- the settlement vouchers, left out when @KessanShiwakeKbn is 1), in the columns of C_ZaiMotochoResult, per account
+-- (@syoriKbn 1), account and sub-account (2), or department and account (3; 4 also per month): for each group a balance
+-- row (Syubetsu 1: the opening balance of the year - M_ZaiKamokuZandaka.KishuZandaka for accounts, M_ZaiHojoZandaka for
+-- sub-accounts, 0 for departments - with the change of the months before @FromTsuki, on the debit side for a debit
+-- account, the credit side for a credit account; dated the first day of its month and with an empty MotoMMDD, as
+-- ZaiGtMotochoLogic dates the carry-forward rows it makes itself), then one row per voucher side standing on it (Syubetsu 10: the own side
+-- Ji..., the other side Aite..., the amount and the side's tax in MotoKari/Kashi...Kingaku by the own side,
+-- JiKariKashiFlg '0' debit, '1' credit), in date and entry order (MotochoSortKey). Accounts: all (@OutPutKamoku 0), the
+-- code range @JiKamokuCodeFrom-To with the sub-account codes at its ends (1), or the listed @JiShiteiKamoku/Hojo (2);
+-- departments within @JiBumonCodeFrom-To when given. Zandaka is left to the caller; the colour, total-transfer and
+-- @outputKbn switches are taken and not used.
+CREATE PROCEDURE UP_ZaiGtGetMotochoData
+    @JimushoID nvarchar(20),
+    @NaibuID int,
+    @FromTsuki int,
+    @ToTsuki int,
+    @syoriKbn int,
+    @outputKbn int,
+    @KessanShiwakeKbn int,
+    @KiKbn int,
+    @JiKamokuCodeFrom int,
+    @JiKamokuCodeTo int,
+    @JiHojoCodeFrom nvarchar(20),
+    @JiHojoCodeTo nvarchar(20),
+    @JiBumonCodeFrom nvarchar(20),
+    @JiBumonCodeTo nvarchar(20),
+    @OutPutKamoku int,
+    @JiShiteiKamoku01 int = 0,
+    @JiShiteiHojo01 nvarchar(20) = '',
+    @JiShiteiKamoku02 int = 0,
+    @JiShiteiHojo02 nvarchar(20) = '',
+    @JiShiteiKamoku03 int = 0,
+    @JiShiteiHojo03 nvarchar(20) = '',
+    @JiShiteiKamoku04 int = 0,
+    @JiShiteiHojo04 nvarchar(20) = '',
+    @JiShiteiKamoku05 int = 0,
+    @JiShiteiHojo05 nvarchar(20) = '',
+    @JiShiteiKamoku06 int = 0,
+    @JiShiteiHojo06 nvarchar(20) = '',
+    @JiShiteiKamoku07 int = 0,
+    @JiShiteiHojo07 nvarchar(20) = '',
+    @JiShiteiKamoku08 int = 0,
+    @JiShiteiHojo08 nvarchar(20) = '',
+    @JiShiteiKamoku09 int = 0,
+    @JiShiteiHojo09 nvarchar(20) = '',
+    @JiShiteiKamoku10 int = 0,
+    @JiShiteiHojo10 nvarchar(20) = '',
+    @ColorInputKbn nvarchar(2) = NULL,
+    @ColorZeiritsuKbn nvarchar(2) = NULL,
+    @ColorKazeiKbnFrom int = NULL,
+    @ColorKazeiKbnTo int = NULL,
+    @ColorSeikyuKbn nvarchar(2) = NULL,
+    @DisableGokeiTenki bit = 0
+AS
+WITH Tsuki (Tsukisu, KikanFrom, KikanTo) AS (
+    SELECT T.Tsukisu, T.KikanFrom, T.KikanTo
+      FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS T
+     WHERE T.KiKbn = CAST(@KiKbn AS int) AND T.Tsukisu <= @ToTsuki
+),
+Side (SerialNumber, Tsukisu, DenpyoDate, KessanKbn, NaibuTorihikiKbn, InputSortNumber, DenpyoNumber, Tekiyo, KakuninMarkNaibuID, InputStyleKbn,
+      ModeKbn, TokureiName, Flg, JiKamokuNaibuID, JiHojoNaibuID, JiBumonNaibuID, JiInputKbn, JiZeiritsuKbn, JiKazeiKbn, JiSeikyuKbn, JiZeigaku,
+      AiteKamokuNaibuID, AiteHojoNaibuID, AiteBumonNaibuID, AiteInputKbn, AiteZeiritsuKbn, AiteKazeiKbn, AiteSeikyuKbn, Kingaku) AS (
+    SELECT D.SerialNumber, T.Tsukisu, CAST(D.DenpyoDate AS datetime), D.KessanKbn, D.NaibuTorihikiKbn, D.InputSortNumber, D.DenpyoNumber, D.Tekiyo,
+           D.KakuninMarkNaibuID, D.InputStyleKbn, D.ModeKbn, D.TokureiName, '0',
+           D.KariKamokuNaibuID, ISNULL(D.KariHojoNaibuID, 0), ISNULL(D.KariBumonNaibuID, 0), D.KariInputKbn, D.KariZeiritsuKbn, D.KariKazeiKbn, D.KariSeikyuKbn,
+           ISNULL(D.KariKariUkeShohizei, 0) + ISNULL(D.KariKariBaraiShohizei, 0),
+           D.KashiKamokuNaibuID, ISNULL(D.KashiHojoNaibuID, 0), ISNULL(D.KashiBumonNaibuID, 0), D.KashiInputKbn, D.KashiZeiritsuKbn, D.KashiKazeiKbn, D.KashiSeikyuKbn,
+           ISNULL(D.Kingaku, 0)
+      FROM M_ZaiShiwakeDenpyo AS D
+      JOIN Tsuki AS T ON CAST(D.DenpyoDate AS datetime) BETWEEN T.KikanFrom AND T.KikanTo
+                     AND ((T.Tsukisu = 13 AND D.KessanKbn = '2') OR (T.Tsukisu <> 13 AND ISNULL(D.KessanKbn, '0') <> '2'))
+     WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0 AND (@KessanShiwakeKbn <> 1 OR ISNULL(D.KessanKbn, '0') <> '2')
+    UNION ALL
+    SELECT D.SerialNumber, T.Tsukisu, CAST(D.DenpyoDate AS datetime), D.KessanKbn, D.NaibuTorihikiKbn, D.InputSortNumber, D.DenpyoNumber, D.Tekiyo,
+           D.KakuninMarkNaibuID, D.InputStyleKbn, D.ModeKbn, D.TokureiName, '1',
+           D.KashiKamokuNaibuID, ISNULL(D.KashiHojoNaibuID, 0), ISNULL(D.KashiBumonNaibuID, 0), D.KashiInputKbn, D.KashiZeiritsuKbn, D.KashiKazeiKbn, D.KashiSeikyuKbn,
+           ISNULL(D.KashiKariUkeShohizei, 0) + ISNULL(D.KashiKariBaraiShohizei, 0),
+           D.KariKamokuNaibuID, ISNULL(D.KariHojoNaibuID, 0), ISNULL(D.KariBumonNaibuID, 0), D.KariInputKbn, D.KariZeiritsuKbn, D.KariKazeiKbn, D.KariSeikyuKbn,
+           ISNULL(D.Kingaku, 0)
+      FROM M_ZaiShiwakeDenpyo AS D
+      JOIN Tsuki AS T ON CAST(D.DenpyoDate AS datetime) BETWEEN T.KikanFrom AND T.KikanTo
+                     AND ((T.Tsukisu = 13 AND D.KessanKbn = '2') OR (T.Tsukisu <> 13 AND ISNULL(D.KessanKbn, '0') <> '2'))
+     WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0 AND (@KessanShiwakeKbn <> 1 OR ISNULL(D.KessanKbn, '0') <> '2')
+),
+Line AS (
+    SELECT S.*, K.KamokuCode AS JiKamokuCode, K.KamokuCodeChar AS JiKamokuCodeChar, K.HyojiName AS JiHyojiName, K.KariKashiKbn AS JiTaishaku,
+           K.HojoShiyoKbn AS JiHojoShiyoKbn, K.BumonShiyoKbn AS JiBumonShiyoKbn, K.ProjectShiyoKbn AS JiProjectShiyoKbn,
+           H.HojoCode AS JiHojoCode, H.HyojiName AS JiHojoHyojiName, B.BumonCode AS JiBumonCode, B.BumonName AS JiBumonName,
+           CASE WHEN @syoriKbn = 2 THEN S.JiHojoNaibuID ELSE 0 END AS GHojo,
+           CASE WHEN @syoriKbn IN (3, 4) THEN S.JiBumonNaibuID ELSE 0 END AS GBumon,
+           CASE WHEN @syoriKbn = 4 THEN S.Tsukisu ELSE 0 END AS GTsuki
+      FROM Side AS S
+      JOIN M_ZaiKanjoKamoku AS K ON K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID AND K.KamokuNaibuID = S.JiKamokuNaibuID
+      LEFT JOIN M_ZaiHojoKamoku AS H ON H.JimushoID = @JimushoID AND H.NaibuID = @NaibuID AND H.KamokuNaibuID = S.JiKamokuNaibuID AND H.HojoNaibuID = S.JiHojoNaibuID
+      LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS B ON B.JimushoID = @JimushoID AND B.NaibuID = @NaibuID AND B.BumonNaibuID = S.JiBumonNaibuID
+     WHERE (ISNULL(@OutPutKamoku, 0) = 0
+            OR (@OutPutKamoku = 1
+                AND (@JiKamokuCodeFrom = 0 OR K.KamokuCode > @JiKamokuCodeFrom OR (K.KamokuCode = @JiKamokuCodeFrom AND (ISNULL(@JiHojoCodeFrom, '') = '' OR ISNULL(H.HojoCode, '') >= @JiHojoCodeFrom)))
+                AND (@JiKamokuCodeTo = 0 OR K.KamokuCode < @JiKamokuCodeTo OR (K.KamokuCode = @JiKamokuCodeTo AND (ISNULL(@JiHojoCodeTo, '') = '' OR ISNULL(H.HojoCode, '') <= @JiHojoCodeTo))))
+            OR (@OutPutKamoku = 2 AND ((K.KamokuCode = @JiShiteiKamoku01 AND (ISNULL(@JiShiteiHojo01, '') = '' OR ISNULL(H.HojoCode, '') = @JiShiteiHojo01)) OR (K.KamokuCode = @JiShiteiKamoku02 AND (ISNULL(@JiShiteiHojo02, '') = '' OR ISNULL(H.HojoCode, '') = @JiShiteiHojo02)) OR (K.KamokuCode = @JiShiteiKamoku03 AND (ISNULL(@JiShiteiHojo03, '') = '' OR ISNULL(H.HojoCode, '') = @JiShiteiHojo03)) OR (K.KamokuCode = @JiShiteiKamoku04 AND (ISNULL(@JiShiteiHojo04, '') = '' OR ISNULL(H.HojoCode, '') = @JiShiteiHojo04)) OR (K.KamokuCode = @JiShiteiKamoku05 AND (ISNULL(@JiShiteiHojo05, '') = '' OR ISNULL(H.HojoCode, '') = @JiShiteiHojo05)) OR (K.KamokuCode = @JiShiteiKamoku06 AND (ISNULL(@JiShiteiHojo06, '') = '' OR ISNULL(H.HojoCode, '') = @JiShiteiHojo06)) OR (K.KamokuCode = @JiShiteiKamoku07 AND (ISNULL(@JiShiteiHojo07, '') = '' OR ISNULL(H.HojoCode, '') = @JiShiteiHojo07)) OR (K.KamokuCode = @JiShiteiKamoku08 AND (ISNULL(@JiShiteiHojo08, '') = '' OR ISNULL(H.HojoCode, '') = @JiShiteiHojo08)) OR (K.KamokuCode = @JiShiteiKamoku09 AND (ISNULL(@JiShiteiHojo09, '') = '' OR ISNULL(H.HojoCode, '') = @JiShiteiHojo09)) OR (K.KamokuCode = @JiShiteiKamoku10 AND (ISNULL(@JiShiteiHojo10, '') = '' OR ISNULL(H.HojoCode, '') = @JiShiteiHojo10)))))
+       AND (ISNULL(@JiBumonCodeFrom, '') = '' OR B.BumonCode >= @JiBumonCodeFrom)
+       AND (ISNULL(@JiBumonCodeTo, '') = '' OR B.BumonCode <= @JiBumonCodeTo)
+),
+Result AS (
+    SELECT 1 AS Syubetsu, L.JiKamokuNaibuID, L.GHojo, L.GBumon, CASE WHEN @syoriKbn = 4 THEN L.GTsuki ELSE @FromTsuki END AS Tsukisuu,
+           MIN(L.JiKamokuCode) AS JiKamokuCode, MIN(L.JiKamokuCodeChar) AS JiKamokuCodeChar, MIN(L.JiHyojiName) AS JiHyojiName,
+           MIN(L.JiHojoShiyoKbn) AS JiHojoShiyoKbn, MIN(L.JiBumonShiyoKbn) AS JiBumonShiyoKbn, MIN(L.JiProjectShiyoKbn) AS JiProjectShiyoKbn,
+           MIN(CASE WHEN @syoriKbn = 2 THEN L.JiHojoCode END) AS JiHojoCode, MIN(CASE WHEN @syoriKbn = 2 THEN L.JiHojoHyojiName END) AS JiHojoHyojiName,
+           MIN(CASE WHEN @syoriKbn IN (3, 4) THEN L.JiBumonCode END) AS JiBumonCode, MIN(CASE WHEN @syoriKbn IN (3, 4) THEN L.JiBumonName END) AS JiBumonName,
+           CASE WHEN MIN(L.JiTaishaku) = '1' THEN 0 ELSE 1 END
+             * (CASE WHEN @syoriKbn = 1 THEN ISNULL((SELECT MAX(Z.KishuZandaka) FROM M_ZaiKamokuZandaka AS Z WHERE Z.JimushoID = @JimushoID AND Z.NaibuID = @NaibuID AND Z.KamokuNaibuID = L.JiKamokuNaibuID AND Z.KiKbn = CAST(@KiKbn AS nvarchar(2))), 0)
+                     WHEN @syoriKbn = 2 THEN ISNULL((SELECT MAX(Z.KishuZandaka) FROM M_ZaiHojoZandaka AS Z WHERE Z.JimushoID = @JimushoID AND Z.NaibuID = @NaibuID AND Z.KamokuNaibuID = L.JiKamokuNaibuID AND Z.HojoNaibuID = L.GHojo AND Z.KiKbn = CAST(@KiKbn AS nvarchar(2))), 0)
+                     ELSE 0 END
+                + SUM(CASE WHEN L.Tsukisu < CASE WHEN @syoriKbn = 4 THEN L.GTsuki ELSE @FromTsuki END THEN CASE WHEN L.Flg = '0' THEN L.Kingaku ELSE -L.Kingaku END * CASE WHEN L.JiTaishaku = '1' THEN -1 ELSE 1 END ELSE 0 END)) AS MotoKariKingaku,
+           CASE WHEN MIN(L.JiTaishaku) = '1' THEN 1 ELSE 0 END
+             * (CASE WHEN @syoriKbn = 1 THEN ISNULL((SELECT MAX(Z.KishuZandaka) FROM M_ZaiKamokuZandaka AS Z WHERE Z.JimushoID = @JimushoID AND Z.NaibuID = @NaibuID AND Z.KamokuNaibuID = L.JiKamokuNaibuID AND Z.KiKbn = CAST(@KiKbn AS nvarchar(2))), 0)
+                     WHEN @syoriKbn = 2 THEN ISNULL((SELECT MAX(Z.KishuZandaka) FROM M_ZaiHojoZandaka AS Z WHERE Z.JimushoID = @JimushoID AND Z.NaibuID = @NaibuID AND Z.KamokuNaibuID = L.JiKamokuNaibuID AND Z.HojoNaibuID = L.GHojo AND Z.KiKbn = CAST(@KiKbn AS nvarchar(2))), 0)
+                     ELSE 0 END
+                + SUM(CASE WHEN L.Tsukisu < CASE WHEN @syoriKbn = 4 THEN L.GTsuki ELSE @FromTsuki END THEN CASE WHEN L.Flg = '0' THEN L.Kingaku ELSE -L.Kingaku END * CASE WHEN L.JiTaishaku = '1' THEN -1 ELSE 1 END ELSE 0 END)) AS MotoKashiKingaku,
+           CAST(NULL AS int) AS SerialNumber, CAST(NULL AS datetime) AS DenpyoDate, 0 AS InputSortNumber, CAST(NULL AS nvarchar(2)) AS Flg
+      FROM Line AS L
+     GROUP BY L.JiKamokuNaibuID, L.GHojo, L.GBumon, CASE WHEN @syoriKbn = 4 THEN L.GTsuki ELSE @FromTsuki END
+    UNION ALL
+    SELECT 10, L.JiKamokuNaibuID, L.GHojo, L.GBumon, L.Tsukisu, L.JiKamokuCode, L.JiKamokuCodeChar, L.JiHyojiName, L.JiHojoShiyoKbn, L.JiBumonShiyoKbn,
+           L.JiProjectShiyoKbn, L.JiHojoCode, L.JiHojoHyojiName, L.JiBumonCode, L.JiBumonName,
+           CASE WHEN L.Flg = '0' THEN L.Kingaku ELSE 0 END, CASE WHEN L.Flg = '1' THEN L.Kingaku ELSE 0 END,
+           L.SerialNumber, L.DenpyoDate, L.InputSortNumber, L.Flg
+      FROM Line AS L
+     WHERE L.Tsukisu >= @FromTsuki
+)
+SELECT @JimushoID AS JimushoID, CAST(@NaibuID AS int) AS NaibuID, R.Syubetsu, R.Tsukisuu, R.SerialNumber, ISNULL(R.DenpyoDate, OT.KikanFrom) AS DenpyoDate,
+       YEAR(ISNULL(R.DenpyoDate, OT.KikanFrom)) AS MotoYY, CASE WHEN R.DenpyoDate IS NULL THEN '' ELSE RIGHT('0' + CAST(MONTH(R.DenpyoDate) AS nvarchar(2)), 2) + '/' + RIGHT('0' + CAST(DAY(R.DenpyoDate) AS nvarchar(2)), 2) END AS MotoMMDD,
+       R.JiKamokuNaibuID, R.JiKamokuCode, R.JiKamokuCodeChar, R.JiHyojiName, R.JiHojoShiyoKbn, R.JiBumonShiyoKbn, R.JiProjectShiyoKbn,
+       CASE WHEN R.Syubetsu = 1 THEN R.GHojo ELSE L.JiHojoNaibuID END AS JiHojoNaibuID, R.JiHojoCode, R.JiHojoHyojiName,
+       CASE WHEN R.Syubetsu = 1 THEN R.GBumon ELSE L.JiBumonNaibuID END AS JiBumonNaibuID, R.JiBumonCode, R.JiBumonName,
+       R.Flg AS JiKariKashiFlg, R.MotoKariKingaku, R.MotoKashiKingaku,
+       CASE WHEN R.Flg = '0' THEN L.JiZeigaku ELSE 0 END AS MotoKariShohizeiKingaku, CASE WHEN R.Flg = '1' THEN L.JiZeigaku ELSE 0 END AS MotoKashiShohizeiKingaku,
+       L.KessanKbn, CASE WHEN R.Tsukisuu = 13 THEN '1' ELSE '0' END AS KessanTsukiKbn, L.NaibuTorihikiKbn, L.InputSortNumber, L.DenpyoNumber, L.Tekiyo,
+       L.KakuninMarkNaibuID, L.InputStyleKbn, L.ModeKbn, L.TokureiName, CAST(0 AS bit) AS IsZeinukiSeparation,
+       L.JiInputKbn, L.JiZeiritsuKbn, L.JiKazeiKbn, L.JiSeikyuKbn,
+       L.AiteKamokuNaibuID, AK.KamokuCode AS AiteKamokuCode, AK.KamokuCodeChar AS AiteKamokuCodeChar, AK.HyojiName AS AiteHyojiName,
+       AK.HojoShiyoKbn AS AiteHojoShiyoKbn, AK.BumonShiyoKbn AS AiteBumonShiyoKbn, AK.ProjectShiyoKbn AS AiteProjectShiyoKbn,
+       L.AiteHojoNaibuID, AH.HojoCode AS AiteHojoCode, AH.HyojiName AS AiteHojoHyojiName, L.AiteBumonNaibuID, AB.BumonCode AS AiteBumonCode,
+       AB.BumonName AS AiteBumonName, L.AiteInputKbn, L.AiteZeiritsuKbn, L.AiteKazeiKbn, L.AiteSeikyuKbn,
+       0 AS Zandaka, CAST(0 AS bit) AS ColorFlg, CAST(0 AS bit) AS IsMenzei, CAST(0 AS bit) AS IsOutsideData, CAST(0 AS bit) AS IsFilterEdit, 0 AS OutsideKingaku,
+       ROW_NUMBER() OVER (ORDER BY R.GBumon, R.JiKamokuCode, R.GHojo, R.Tsukisuu, R.Syubetsu, R.DenpyoDate, R.InputSortNumber, R.SerialNumber, R.Flg) AS MotochoSortKey
+  FROM Result AS R
+  LEFT JOIN Line AS L ON R.Syubetsu = 10 AND L.SerialNumber = R.SerialNumber AND L.Flg = R.Flg AND L.JiKamokuNaibuID = R.JiKamokuNaibuID
+  LEFT JOIN Tsuki AS OT ON R.Syubetsu = 1 AND OT.Tsukisu = R.Tsukisuu
+  LEFT JOIN M_ZaiKanjoKamoku AS AK ON AK.JimushoID = @JimushoID AND AK.NaibuID = @NaibuID AND AK.KamokuNaibuID = L.AiteKamokuNaibuID
+  LEFT JOIN M_ZaiHojoKamoku AS AH ON AH.JimushoID = @JimushoID AND AH.NaibuID = @NaibuID AND AH.KamokuNaibuID = L.AiteKamokuNaibuID AND AH.HojoNaibuID = L.AiteHojoNaibuID
+  LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS AB ON AB.JimushoID = @JimushoID AND AB.NaibuID = @NaibuID AND AB.BumonNaibuID = L.AiteBumonNaibuID
+ ORDER BY MotochoSortKey
+GO

@@ -1423,11 +1423,14 @@ CREATE TABLE [M_CmmKomonsakiBank] (
     [LastUpdateTime] datetime NULL
 );
 
--- M_CmmKomonsakiBumonInfo: columns from the SQL of CmmKomonsakiBumonInfoDac.vb
+-- M_CmmKomonsakiBumonInfo: columns from the SQL of CmmKomonsakiBumonInfoDac.vb, and the columns of its typed DataSet, which the DAC fills with SELECT *
 CREATE TABLE [M_CmmKomonsakiBumonInfo] (
     [JimushoID] nvarchar(20) NULL,
     [NaibuID] int NULL,
     [BumonCode] nvarchar(20) NULL,
+    [BumonName] nvarchar(100) NULL,
+    [BumonLevel] nvarchar(100) NULL,
+    [CommonhiBumon] nvarchar(2) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -1636,7 +1639,8 @@ CREATE TABLE [M_ZaiBasicCheckControl] (
     CONSTRAINT [PK_M_ZaiBasicCheckControl] PRIMARY KEY ([JimushoID], [CheckType])
 );
 
--- M_ZaiBumonHaifuHassei: columns from the SQL of ZaiBumonHaifuHasseiDac.vb
+-- M_ZaiBumonHaifuHassei: columns from the SQL of ZaiBumonHaifuHasseiDac.vb; the months 1-11 beside the 12 and 13 the
+-- callers name, as UP_ZaiFw2SetBumonHaifugaku writes every month
 CREATE TABLE [M_ZaiBumonHaifuHassei] (
     [JimushoID] nvarchar(20) NULL,
     [NaibuID] int NULL,
@@ -1644,6 +1648,28 @@ CREATE TABLE [M_ZaiBumonHaifuHassei] (
     [BumonNaibuID] int NULL,
     [KamokuNaibuID] int NULL,
     [KiKbn] nvarchar(2) NULL,
+    [HaifuHasseiGaku1KessanNashi] decimal(15,0) NULL,
+    [HaifuHasseiGaku1] decimal(15,0) NULL,
+    [HaifuHasseiGaku2KessanNashi] decimal(15,0) NULL,
+    [HaifuHasseiGaku2] decimal(15,0) NULL,
+    [HaifuHasseiGaku3KessanNashi] decimal(15,0) NULL,
+    [HaifuHasseiGaku3] decimal(15,0) NULL,
+    [HaifuHasseiGaku4KessanNashi] decimal(15,0) NULL,
+    [HaifuHasseiGaku4] decimal(15,0) NULL,
+    [HaifuHasseiGaku5KessanNashi] decimal(15,0) NULL,
+    [HaifuHasseiGaku5] decimal(15,0) NULL,
+    [HaifuHasseiGaku6KessanNashi] decimal(15,0) NULL,
+    [HaifuHasseiGaku6] decimal(15,0) NULL,
+    [HaifuHasseiGaku7KessanNashi] decimal(15,0) NULL,
+    [HaifuHasseiGaku7] decimal(15,0) NULL,
+    [HaifuHasseiGaku8KessanNashi] decimal(15,0) NULL,
+    [HaifuHasseiGaku8] decimal(15,0) NULL,
+    [HaifuHasseiGaku9KessanNashi] decimal(15,0) NULL,
+    [HaifuHasseiGaku9] decimal(15,0) NULL,
+    [HaifuHasseiGaku10KessanNashi] decimal(15,0) NULL,
+    [HaifuHasseiGaku10] decimal(15,0) NULL,
+    [HaifuHasseiGaku11KessanNashi] decimal(15,0) NULL,
+    [HaifuHasseiGaku11] decimal(15,0) NULL,
     [HaifuHasseiGaku12KessanNashi] decimal(15,0) NULL,
     [HaifuHasseiGaku12] decimal(15,0) NULL,
     [HaifuHasseiGaku13KessanNashi] decimal(15,0) NULL,
@@ -1922,12 +1948,19 @@ CREATE TABLE [M_ZaiCFChoseiKamoku] (
     [LastUpdateTime] datetime NULL
 );
 
--- M_ZaiCFChoseiKamokuGenpon: columns from the SQL of ZaiCFChoseiKamokuGenponDac.vb
+-- M_ZaiCFChoseiKamokuGenpon: columns from the SQL of ZaiCFChoseiKamokuGenponDac.vb,
+-- and the columns ZaiCfCfChoseiKamokuDac.InsertInfoFromGenpon (045) copies from it
 CREATE TABLE [M_ZaiCFChoseiKamokuGenpon] (
     [JimushoID] nvarchar(20) NULL,
     [KamokuTaikeiID] nvarchar(20) NULL,
     [ChoseiInputKbn] nvarchar(2) NULL,
     [ChoseiKamokuNaibuID] int NULL,
+    [DisplayOrder] int NULL,
+    [ChoseiKamokuCode] nvarchar(20) NULL,
+    [ChoseiKamokuName] nvarchar(100) NULL,
+    [ChoseiKamokuKbn] nvarchar(2) NULL,
+    [DeleteKahiKbn] bit NULL,
+    [Biko] nvarchar(100) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -1952,13 +1985,19 @@ CREATE TABLE [M_ZaiCFChoseiKamokuInyoSettei] (
     [LastUpdateTime] datetime NULL
 );
 
--- M_ZaiCFChoseiKamokuInyoSetteiGenpon: columns from the SQL of ZaiCFChoseiKamokuInyoSetteiGenponDac.vb
+-- M_ZaiCFChoseiKamokuInyoSetteiGenpon: columns from the SQL of ZaiCFChoseiKamokuInyoSetteiGenponDac.vb,
+-- and the columns ZaiCfCfChoseiKamokuInyoSetteiDac.InsertInfoFromGenpon (045) copies from it
 CREATE TABLE [M_ZaiCFChoseiKamokuInyoSetteiGenpon] (
     [JimushoID] nvarchar(20) NULL,
     [KamokuTaikeiID] nvarchar(20) NULL,
     [ChoseiInputKbn] nvarchar(2) NULL,
     [ChoseiKamokuNaibuID] int NULL,
     [Renban] int NULL,
+    [ShikibetsuKamokuKbn] nvarchar(2) NULL,
+    [ShosaiChoseiInputKbn] nvarchar(2) NULL,
+    [ShikibetsuKamokuNaibuID] int NULL,
+    [KagenKbn] nvarchar(2) NULL,
+    [InyoKbn] nvarchar(2) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -2026,11 +2065,19 @@ CREATE TABLE [M_ZaiCFKamoku] (
     [LastUpdateTime] datetime NULL
 );
 
--- M_ZaiCFKamokuGenpon: columns from the SQL of ZaiCFKamokuGenponDac.vb
+-- M_ZaiCFKamokuGenpon: columns from the SQL of ZaiCFKamokuGenponDac.vb,
+-- and the columns ZaiCfCfKamokuDac.InsertInfoFromGenpon (045) copies from it
 CREATE TABLE [M_ZaiCFKamokuGenpon] (
     [JimushoID] nvarchar(20) NULL,
     [KamokuTaikeiID] nvarchar(20) NULL,
     [CFKamokuNaibuID] int NULL,
+    [DisplayOrder] int NULL,
+    [CFKamokuCode] nvarchar(20) NULL,
+    [CFKamokuName] nvarchar(100) NULL,
+    [MidashiMeisaiKbn] nvarchar(2) NULL,
+    [ShukeissakiCFKamokuNaibuID] int NULL,
+    [MidashiCFKamokuNaibuID] int NULL,
+    [BunsekiKbn] nvarchar(2) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -2054,13 +2101,19 @@ CREATE TABLE [M_ZaiCFKamokuInyoSettei] (
     [LastUpdateTime] datetime NULL
 );
 
--- M_ZaiCFKamokuInyoSetteiGenpon: columns from the SQL of ZaiCFKamokuInyoSetteiGenponDac.vb
+-- M_ZaiCFKamokuInyoSetteiGenpon: columns from the SQL of ZaiCFKamokuInyoSetteiGenponDac.vb,
+-- and the columns ZaiCfCfKamokuInyoSetteiDac.InsertInfoFromGenpon (045) copies from it
 CREATE TABLE [M_ZaiCFKamokuInyoSetteiGenpon] (
     [JimushoID] nvarchar(20) NULL,
     [KamokuTaikeiID] nvarchar(20) NULL,
     [CFKamokuNaibuID] int NULL,
     [Renban] int NULL,
     [NaibuID] int NULL,
+    [ShikibetsuKamokuKbn] nvarchar(2) NULL,
+    [ChoseiInputKbn] nvarchar(2) NULL,
+    [ShikibetsuKamokuNaibuID] int NULL,
+    [KagenKbn] nvarchar(2) NULL,
+    [InyoKbn] nvarchar(2) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -2355,8 +2408,10 @@ CREATE TABLE [M_ZaiEtaxKanjoKamokuMapping] (
 );
 
 -- M_ZaiEtaxKanjoKamokuMappingGenpon: typed DataSet ZaiEtaxKanjoKamokuMappingGenponData.Designer.vb
+-- (NaibuID: ZaiEtaxKanjoKamokuMappingGenponDac.DeleteInfo narrows by it)
 CREATE TABLE [M_ZaiEtaxKanjoKamokuMappingGenpon] (
     [JimushoID] nvarchar(20) NOT NULL,
+    [NaibuID] int NULL,
     [KamokuTaikeiID] int NOT NULL,
     [YosoKbn] nvarchar(2) NOT NULL,
     [IsTitle] bit NOT NULL,
@@ -2481,8 +2536,10 @@ CREATE TABLE [M_ZaiFintechMappingReceipt] (
 );
 
 -- M_ZaiFintechYosoConvertBank: columns from the SQL of ZaiFintechYosoConvertBankDac.vb
+-- (NaibuID: ZaiFintechYosoConvertBankDac.DeleteInfo narrows by it)
 CREATE TABLE [M_ZaiFintechYosoConvertBank] (
     [JimushoID] nvarchar(20) NULL,
+    [NaibuID] int NULL,
     [CategoryID] nvarchar(20) NULL,
     [GenreID] nvarchar(20) NULL,
     [RowVersion] timestamp,
@@ -2490,9 +2547,19 @@ CREATE TABLE [M_ZaiFintechYosoConvertBank] (
     [LastUpdateTime] datetime NULL
 );
 
--- M_ZaiFintechYosoConvertReceipt: columns from the SQL of ZaiFintechYosoConvertReceiptDac.vb
+-- M_ZaiFintechYosoConvertReceipt: columns from the SQL of ZaiFintechYosoConvertReceiptDac.vb, and the columns of its typed DataSet, which the DAC fills with SELECT *
+-- (NaibuID: ZaiFintechYosoConvertReceiptDac.DeleteInfo narrows by it)
 CREATE TABLE [M_ZaiFintechYosoConvertReceipt] (
     [JimushoID] nvarchar(20) NULL,
+    [NaibuID] int NULL,
+    [ReceiptYoso] nvarchar(100) NULL,
+    [ReceiptYosoName] nvarchar(100) NULL,
+    [KariKashiKbn] nvarchar(2) NULL,
+    [YosoKbnHojin] nvarchar(100) NULL,
+    [YosoKbnKojin] nvarchar(100) NULL,
+    [YosoKbnHojinIgyo] nvarchar(100) NULL,
+    [YosoKbnKojinIgyo] nvarchar(100) NULL,
+    [YosoKbnHojinKensetsu] nvarchar(100) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -2917,7 +2984,7 @@ CREATE TABLE [M_ZaiKabunushiColumnSettei] (
     [LastUpdateTime] datetime NULL
 );
 
--- M_ZaiKabunushiInyoSettei: columns from the SQL of ZaiKabunushiInyoSetteiDac.vb
+-- M_ZaiKabunushiInyoSettei: columns from the SQL of ZaiKabunushiInyoSetteiDac.vb, and the columns of its typed DataSet, which the DAC fills with SELECT *
 CREATE TABLE [M_ZaiKabunushiInyoSettei] (
     [JimushoID] nvarchar(20) NULL,
     [ColumnID] nvarchar(20) NULL,
@@ -2929,6 +2996,11 @@ CREATE TABLE [M_ZaiKabunushiInyoSettei] (
     [KashiKamokuKbn] nvarchar(2) NULL,
     [ZandakaSettei] nvarchar(100) NULL,
     [ZandakaKbn] nvarchar(2) NULL,
+    [InyoSetteiShurui] nvarchar(2) NULL,
+    [SeifuKbn] nvarchar(2) NULL,
+    [FukusuSetteiKetsugoKbn] nvarchar(2) NULL,
+    [KariIcchiKbn] nvarchar(2) NULL,
+    [KashiIcchiKbn] nvarchar(2) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -4110,7 +4182,7 @@ CREATE TABLE [M_ZaiPrintYoyakuGenpon] (
 CREATE TABLE [M_ZaiProjectChohyoName] (
     [JimushoID] nvarchar(20) NULL,
     [NaibuID] int NULL,
-    [ChohyoNameHaifugaku] decimal(15,0) NULL,
+    [ChohyoNameHaifugaku] nvarchar(100) NULL,
     [ChohyoNameKanri] nvarchar(100) NULL,
     [WordNameKaishi] nvarchar(100) NULL,
     [WordNameShuryo] nvarchar(100) NULL,
@@ -4122,15 +4194,52 @@ CREATE TABLE [M_ZaiProjectChohyoName] (
     [ChohyoNameGenkaRengetsu] nvarchar(100) NULL,
     [ChohyoNameZandakaTangetsu] nvarchar(100) NULL,
     [ChohyoNameHaifusaki] nvarchar(100) NULL,
+    [ChohyoNameDaicho] nvarchar(100) NULL,
+    [ChohyoNameGenka] nvarchar(100) NULL,
+    [ChohyoNameSonneki] nvarchar(100) NULL,
+    [KeihiName1] nvarchar(100) NULL,
+    [KeihiName2] nvarchar(100) NULL,
+    [KeihiName3] nvarchar(100) NULL,
+    [KeihiName4] nvarchar(100) NULL,
+    [KeihiName5] nvarchar(100) NULL,
+    [KeihiName6] nvarchar(100) NULL,
+    [KeihiName7] nvarchar(100) NULL,
+    [KeihiName8] nvarchar(100) NULL,
+    [GenkaName] nvarchar(100) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
 );
 
--- M_ZaiProjectChohyoNameGenpon: columns from the SQL of ZaiProjectChohyoNameGenponDac.vb
+-- M_ZaiProjectChohyoNameGenpon: columns from the SQL of ZaiProjectChohyoNameGenponDac.vb, and the name columns of
+-- M_ZaiProjectChohyoName, as ZaiPjChohyoNameInitialDac reads its rows with SELECT * into ZaiProjectChohyoNameData
 CREATE TABLE [M_ZaiProjectChohyoNameGenpon] (
     [JimushoID] nvarchar(20) NULL,
     [KamokuTaikeiID] nvarchar(20) NULL,
+    [ChohyoNameHaifugaku] nvarchar(100) NULL,
+    [ChohyoNameKanri] nvarchar(100) NULL,
+    [WordNameKaishi] nvarchar(100) NULL,
+    [WordNameShuryo] nvarchar(100) NULL,
+    [ChohyoNameYosan] nvarchar(100) NULL,
+    [ChohyoNameKanseiKanri] nvarchar(100) NULL,
+    [ColumnNameUriageDaka] nvarchar(100) NULL,
+    [ColumnNameSeizoGenka] nvarchar(100) NULL,
+    [ColumnNameUriageSoRieki] nvarchar(100) NULL,
+    [ChohyoNameGenkaRengetsu] nvarchar(100) NULL,
+    [ChohyoNameZandakaTangetsu] nvarchar(100) NULL,
+    [ChohyoNameHaifusaki] nvarchar(100) NULL,
+    [ChohyoNameDaicho] nvarchar(100) NULL,
+    [ChohyoNameGenka] nvarchar(100) NULL,
+    [ChohyoNameSonneki] nvarchar(100) NULL,
+    [KeihiName1] nvarchar(100) NULL,
+    [KeihiName2] nvarchar(100) NULL,
+    [KeihiName3] nvarchar(100) NULL,
+    [KeihiName4] nvarchar(100) NULL,
+    [KeihiName5] nvarchar(100) NULL,
+    [KeihiName6] nvarchar(100) NULL,
+    [KeihiName7] nvarchar(100) NULL,
+    [KeihiName8] nvarchar(100) NULL,
+    [GenkaName] nvarchar(100) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -4381,10 +4490,11 @@ CREATE TABLE [M_ZaiShiwakeDataExportKomoku] (
     [LastUpdateTime] datetime NULL
 );
 
--- M_ZaiShiwakeDataExportPattern: columns from the SQL of ZaiShiwakeDataExportPatternDac.vb
+-- M_ZaiShiwakeDataExportPattern: columns from the SQL of ZaiShiwakeDataExportPatternDac.vb, and the columns of its typed DataSet, which the DAC fills with SELECT *
 CREATE TABLE [M_ZaiShiwakeDataExportPattern] (
     [JimushoID] nvarchar(20) NULL,
     [PatternID] nvarchar(20) NULL,
+    [ExportPatternName] nvarchar(100) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -4851,11 +4961,29 @@ CREATE TABLE [M_ZaiZeiritsuCustomInfo] (
     [LastUpdateTime] datetime NULL
 );
 
--- M_ZaiZenkiZenzenkiShohizeigaku: columns from the SQL of ZaiZenkiZenzenkiShohizeigakuDac.vb
+-- M_ZaiZenkiZenzenkiShohizeigaku: columns from the SQL of ZaiZenkiZenzenkiShohizeigakuDac.vb, and the columns of its typed DataSet, which the DAC fills with SELECT *
 CREATE TABLE [M_ZaiZenkiZenzenkiShohizeigaku] (
     [JimushoID] nvarchar(20) NULL,
     [NaibuID] int NULL,
     [KiKbn] nvarchar(2) NULL,
+    [KazeiHyojungaku] decimal(15,0) NULL,
+    [KazeiHyojungakuShohizei] decimal(15,0) NULL,
+    [KazeiUriageKazeiShiire] decimal(15,0) NULL,
+    [HikazeiUriageKazeiShiire] decimal(15,0) NULL,
+    [KazeiHikazeiUriageKazeiShiire] decimal(15,0) NULL,
+    [HenkantoTaika] decimal(15,0) NULL,
+    [KashidaoreSonshitsu] decimal(15,0) NULL,
+    [KojoTaishoShiireZeigaku] decimal(15,0) NULL,
+    [HenkantoTaikaZeigaku] decimal(15,0) NULL,
+    [KashidaoreZeigaku] decimal(15,0) NULL,
+    [ShohizeiHonsoku] decimal(15,0) NULL,
+    [ShohizeiKanni] decimal(15,0) NULL,
+    [KazeiUriagedaka] decimal(15,0) NULL,
+    [YushutuUriagedaka] decimal(15,0) NULL,
+    [HiKazeiYushutuUriagedaka] decimal(15,0) NULL,
+    [HiKazeiUriagedaka] decimal(15,0) NULL,
+    [ChihoShohizeiHonsoku] decimal(15,0) NULL,
+    [ChihoShohizeiKanni] decimal(15,0) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -5293,3 +5421,9 @@ CREATE TABLE [T_ShzKentoInfo] (
     PRIMARY KEY ([JimushoID], [NaibuID])
 );
 
+
+-- T_ShzJigyoKazei2005: columns from the SQL of Fwk_DatalistDac.vb (028), which counts the client's rows
+CREATE TABLE [T_ShzJigyoKazei2005] (
+    [JimushoID] nvarchar(20) NOT NULL,
+    [NaibuID] int NOT NULL
+);

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmZaiMsBasicInfoInput
     Inherits Framework.UI.TreeInputBase2
 

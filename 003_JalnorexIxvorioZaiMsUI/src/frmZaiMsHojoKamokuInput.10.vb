@@ -32,8 +32,6 @@ Partial Public Class frmZaiMsHojoKamokuInput
     '工事担当科目・工事原価科目の内部IDを保持（複数)
     ' 最小補助コード
 
-    Private Property ZaiKakuchoKanjoKus As ZaiKakuchoKanjoKusData
-    Private Property ZaiKakuchoHojoKus As ZaiKakuchoHojoKusData
 
     '---------------------------------------------
     ' 機能      : 拡張補助の情報を設定

@@ -557,7 +557,7 @@ Partial Public Class frmZaiMsHojoKamokuInput
 		Dim shohizeiKbnLogicGw As New ZaiFw2ShohizeiKbnLogicGW()
 
 		Dim result As ZaiFw2KazeiKbnbetsuShohizeiKbnDefaultSetteiOutputData
-		Dim komonsakiKazeiDate = ZaiFwUIUtil.GetZeiritsuValidDate(Me.UserContext, KiKbn1)
+		Dim komonsakiKazeiDate = ZaiFwUIUtil.GetZeiritsuValidDate(Me.UserContext, ZaiFwConst.KiKbn.KiKbn1)
 		'Nullチェック
 		Dim strYosoKbn = If(uclKamokuCode.GetSelectRow() Is Nothing, String.Empty, uclKamokuCode.GetSelectRow().YosoKbn)
 

@@ -657,7 +657,7 @@ Partial Public Class frmZaiMsKeyTekiyoInput
     ''' </summary>
     ''' <remarks></remarks>
     ''' ---------------------------------------------------
-    Private Sub F2KeyDown() Handles Me.F2KeyDown
+    Private Sub F2KeyDown() Handles MyBase.F2KeyDown
         ' F2 and F3 validate the same way before the base handles the key.
         Try
             'フォーカスの強制移動を行う
@@ -677,7 +677,7 @@ Partial Public Class frmZaiMsKeyTekiyoInput
     ''' </summary>
     ''' <remarks></remarks>
     ''' ---------------------------------------------------
-    Private Sub F3KeyDown() Handles Me.F3KeyDown
+    Private Sub F3KeyDown() Handles MyBase.F3KeyDown
         Try
             'フォーカスの強制移動を行う
             Me.Validate()

@@ -20,7 +20,7 @@ Partial Public Class frmZaiMsKeyTekiyoInput
     ''' F6キー(行追加)処理
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub F6KeyDown() Handles Me.F6KeyDown
+    Private Sub F6KeyDown() Handles MyBase.F6KeyDown
 
         Try
             'エンター入力でシートを離れるイベントをバイパスされてしまうので無理やり呼ぶ
@@ -188,7 +188,7 @@ Partial Public Class frmZaiMsKeyTekiyoInput
     ''' F7キー(行挿入)処理
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub F7KeyDown() Handles Me.F7KeyDown
+    Private Sub F7KeyDown() Handles MyBase.F7KeyDown
 
         Try
             'エンター入力でシートを離れるイベントをバイパスされてしまうので無理やり呼ぶ

@@ -24,7 +24,7 @@ Partial Public Class frmZaiMsKeyTekiyoInput
     ''' Both grids are frozen and non-editable while rows are removed, and Finally always
     ''' restores them.
     ''' </summary>
-    Private Sub F8KeyDown() Handles Me.F8KeyDown
+    Private Sub F8KeyDown() Handles MyBase.F8KeyDown
         Try
             Dim tekiyoKey As String
             Dim tekiyoKeyRow() As ZaiTekiyoKeyData.M_ZaiTekiyoKeyRow
@@ -211,7 +211,7 @@ Partial Public Class frmZaiMsKeyTekiyoInput
 #End Region
 
 #Region "前頁スクロール（SF2）"
-    Private Sub SF2KeyDown() Handles Me.SF2KeyDown
+    Private Sub SF2KeyDown() Handles MyBase.SF2KeyDown
         Try
             '課税区分ガイドのページをスクロールする。
             guiKazeiKbnGuide.PageScroll(True)
@@ -223,7 +223,7 @@ Partial Public Class frmZaiMsKeyTekiyoInput
 #End Region
 
 #Region "次頁スクロール"
-    Private Sub SF3KeyDown() Handles Me.SF3KeyDown
+    Private Sub SF3KeyDown() Handles MyBase.SF3KeyDown
         Try
             '課税区分ガイドのページをスクロールする。
             guiKazeiKbnGuide.PageScroll(False)
@@ -235,7 +235,7 @@ Partial Public Class frmZaiMsKeyTekiyoInput
 #End Region
 
 #Region "前頁スクロール（SF6）"
-    Private Sub SF6KeyDown() Handles Me.SF6KeyDown
+    Private Sub SF6KeyDown() Handles MyBase.SF6KeyDown
         Try
             ' Only the focused grid scrolls. With neither focused, nothing happens.
             If shtTekiyoKey.Focused.Equals(True) Then
@@ -250,7 +250,7 @@ Partial Public Class frmZaiMsKeyTekiyoInput
 #End Region
 
 #Region "次頁スクロール（SF7）"
-    Private Sub SF7KeyDown() Handles Me.SF7KeyDown
+    Private Sub SF7KeyDown() Handles MyBase.SF7KeyDown
         Try
             If shtTekiyoKey.Focused.Equals(True) Then
                 shtTekiyoKey.Controller.PageScroll(False)
@@ -268,7 +268,7 @@ Partial Public Class frmZaiMsKeyTekiyoInput
     ''' Overwrites the active detail row with the row above it. When that is the last row, a new
     ''' row is appended below.
     ''' </summary>
-    Private Sub SF8KeyDown() Handles Me.SF8KeyDown
+    Private Sub SF8KeyDown() Handles MyBase.SF8KeyDown
         Try
             ' Edit mode is closed before isKazeiKbnError is read.
             shtTekiyoKeyMeisai.KeyAction(KeyAction.ExitEditMode)

@@ -20,7 +20,7 @@ Partial Public Class frmZaiMsKeyTekiyoInput
 #Region "メンバー変数"
 #End Region
 
-	Private Sub SF9KeyDown() Handles Me.SF9KeyDown
+	Private Sub SF9KeyDown() Handles MyBase.SF9KeyDown
 		Try
 			If shtTekiyoKey.Focused.Equals(True) Then
 				Dim ans As DialogResult

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmZaiMsPrintYoyakuInput
     Inherits Jalnorex.Ixvorio.Zai.Fw.UI.frmZaiFwFormBase
 

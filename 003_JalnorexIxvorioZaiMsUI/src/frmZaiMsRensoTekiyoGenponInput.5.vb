@@ -24,7 +24,7 @@ Partial Public Class frmZaiMsRensoTekiyoGenponInput
     ''' <para> 2015/07/06 メッセージ一括対応 </para>
     ''' <para> 2018/03/26 非表示なら行追加しない</para>
     ''' </history>
-    Private Sub F6KeyDown() Handles Me.F6KeyDown
+    Private Sub F6KeyDown() Handles MyBase.F6KeyDown
         Try
             Me.dgdRensoTekiyo.KeyAction(MKeyAction.EndEdit)
             ' No row is added while a tax-category error is pending.
@@ -112,7 +112,7 @@ Partial Public Class frmZaiMsRensoTekiyoGenponInput
     ''' <history>
     ''' <para> 2015/07/06 メッセージ一括対応 </para>
     ''' </history>
-    Private Sub F7KeyDown() Handles Me.F7KeyDown
+    Private Sub F7KeyDown() Handles MyBase.F7KeyDown
         Try
             Me.dgdRensoTekiyo.KeyAction(MKeyAction.EndEdit)
             If isKazeiKbnError = True Then
@@ -173,7 +173,7 @@ Partial Public Class frmZaiMsRensoTekiyoGenponInput
     ''' <history>
     ''' <para> 2015/07/06 メッセージ一括対応 </para>
     ''' </history>
-    Private Sub F8KeyDown() Handles Me.F8KeyDown
+    Private Sub F8KeyDown() Handles MyBase.F8KeyDown
         Try
             If System.Windows.Forms.DialogResult.Yes = UIUtil.ShowMessage(userContext, MsgDelete) Then
                 Dim ranges() As MRange
@@ -274,7 +274,7 @@ Partial Public Class frmZaiMsRensoTekiyoGenponInput
     ''' <history>
     ''' <para> 2015/07/06 メッセージ一括対応 </para>
     ''' </history>
-    Private Sub SF2KeyDown() Handles Me.SF2KeyDown
+    Private Sub SF2KeyDown() Handles MyBase.SF2KeyDown
         Try
             ' Both guides are paged together, so the account-code guide and the tax-category guide
             ' stay on the same page direction.
@@ -294,7 +294,7 @@ Partial Public Class frmZaiMsRensoTekiyoGenponInput
     ''' <history>
     ''' <para> 2015/07/06 メッセージ一括対応 </para>
     ''' </history>
-    Private Sub SF3KeyDown() Handles Me.SF3KeyDown
+    Private Sub SF3KeyDown() Handles MyBase.SF3KeyDown
         Try
             Me.uclKamokuCode.PageScroll(False)
             Me.guiKazeiKbnGuide.PageScroll(False)
@@ -311,7 +311,7 @@ Partial Public Class frmZaiMsRensoTekiyoGenponInput
     ''' <history>
     ''' <para> 2015/07/06 メッセージ一括対応 </para>
     ''' </history>
-    Private Sub SF6KeyDown() Handles Me.SF6KeyDown
+    Private Sub SF6KeyDown() Handles MyBase.SF6KeyDown
         Try
             ' True and False here page the grid in opposite directions, matching the SF2/SF3 pair
             ' used for the guides.
@@ -329,7 +329,7 @@ Partial Public Class frmZaiMsRensoTekiyoGenponInput
     ''' <history>
     ''' <para> 2015/07/06 メッセージ一括対応 </para>
     ''' </history>
-    Private Sub SF7KeyDown() Handles Me.SF7KeyDown
+    Private Sub SF7KeyDown() Handles MyBase.SF7KeyDown
         Try
             Me.dgdRensoTekiyo.Controller.PageScroll(False)
         Catch ex As Exception
@@ -345,7 +345,7 @@ Partial Public Class frmZaiMsRensoTekiyoGenponInput
     ''' <history>
     ''' <para> 2015/07/06 メッセージ一括対応 </para>
     ''' </history>
-    Private Sub SF8KeyDown() Handles Me.SF8KeyDown
+    Private Sub SF8KeyDown() Handles MyBase.SF8KeyDown
         Try
             Dim currentRow As Integer
             Me.dgdRensoTekiyo.KeyAction(MKeyAction.EndEdit)
@@ -426,7 +426,7 @@ Partial Public Class frmZaiMsRensoTekiyoGenponInput
     ''' <history>
     ''' <para> 2015/07/06 メッセージ一括対応 </para>
     ''' </history>
-    Private Sub SF9KeyDown() Handles Me.SF9KeyDown
+    Private Sub SF9KeyDown() Handles MyBase.SF9KeyDown
         Try
             Dim index As Integer
             Dim calledShohizeiKbnLogic As Fw.Data.ZaiFwGetKazeiKbnbetsuShohizeiKbnDefaultGenponOutputData

@@ -21,7 +21,7 @@ Partial Public Class frmZaiMsRensoTekiyoInput
     ''' <summary>
     ''' F6キー押下処理（追加処理）
     ''' </summary>
-    Private Sub F6KeyDown() Handles Me.F6KeyDown
+    Private Sub F6KeyDown() Handles MyBase.F6KeyDown
         Try
             ' Commits the cell being edited. If the commit flags an invalid tax category,
             ' nothing is added, so the bad value stays in front of the user.
@@ -95,7 +95,7 @@ Partial Public Class frmZaiMsRensoTekiyoInput
     ''' <summary>
     ''' F7キー押下処理（挿入）
     ''' </summary>
-    Private Sub F7KeyDown() Handles Me.F7KeyDown
+    Private Sub F7KeyDown() Handles MyBase.F7KeyDown
         Try
             dgdRensoTekiyo.KeyAction(GrapeCity.Win.ElTabelle.MKeyAction.EnterCell)
             ' Same check as F6: an invalid tax category stops the insert.
@@ -145,7 +145,7 @@ Partial Public Class frmZaiMsRensoTekiyoInput
     ''' <summary>
     ''' F8キー押下処理（削除）
     ''' </summary>
-    Private Sub F8KeyDown() Handles Me.F8KeyDown
+    Private Sub F8KeyDown() Handles MyBase.F8KeyDown
         Try
             If DialogResult.Yes = UIUtil.ShowMessage(userContext, MsgDelete, "", "", "", "", "", "") Then
                 Dim selectRange() As MRange = dgdRensoTekiyo.GetSelectionRanges()
@@ -232,7 +232,7 @@ Partial Public Class frmZaiMsRensoTekiyoInput
     ''' <summary>
     ''' シフト＋F2押下処理（前課コード）
     ''' </summary>
-    Private Sub SF2KeyDown() Handles Me.SF2KeyDown
+    Private Sub SF2KeyDown() Handles MyBase.SF2KeyDown
         Try
             ' Pages the account codes and the tax category guide together. Shift+F2 passes
             ' True and Shift+F3 passes False.
@@ -248,7 +248,7 @@ Partial Public Class frmZaiMsRensoTekiyoInput
     ''' <summary>
     ''' シフト＋F3押下処理（次課コード）
     ''' </summary>
-    Private Sub SF3KeyDown() Handles Me.SF3KeyDown
+    Private Sub SF3KeyDown() Handles MyBase.SF3KeyDown
         Try
             uclKamokuCode.PageScroll(False)
             guiKazeiKbnGuide.PageScroll(False)
@@ -265,7 +265,7 @@ Partial Public Class frmZaiMsRensoTekiyoInput
     ''' <summary>
     ''' シフト＋F6キー押下処理（次ページ）
     ''' </summary>
-    Private Sub SF6KeyDown() Handles Me.SF6KeyDown
+    Private Sub SF6KeyDown() Handles MyBase.SF6KeyDown
         Try
             dgdRensoTekiyo.Controller.PageScroll(True)
         Catch ex As Exception
@@ -279,7 +279,7 @@ Partial Public Class frmZaiMsRensoTekiyoInput
     ''' <summary>
     ''' シフト＋F7キー押下処理（前ページ）
     ''' </summary>
-    Private Sub SF7KeyDown() Handles Me.SF7KeyDown
+    Private Sub SF7KeyDown() Handles MyBase.SF7KeyDown
         Try
             dgdRensoTekiyo.Controller.PageScroll(False)
         Catch ex As Exception
@@ -290,7 +290,7 @@ Partial Public Class frmZaiMsRensoTekiyoInput
     ''' <summary>
     ''' シフト＋F8押下処理（行コピー）
     ''' </summary>
-    Private Sub SF8KeyDown() Handles Me.SF8KeyDown
+    Private Sub SF8KeyDown() Handles MyBase.SF8KeyDown
         Try
             dgdRensoTekiyo.KeyAction(GrapeCity.Win.ElTabelle.MKeyAction.EnterCell)
             Dim rowIndex As Integer = dgdRensoTekiyo.ActivePosition.MRow
@@ -366,7 +366,7 @@ Partial Public Class frmZaiMsRensoTekiyoInput
     ''' <summary>
     ''' シフト＋F9キー押下処理（書式初期化処理）
     ''' </summary>
-    Private Sub SF9KeyDown() Handles Me.SF9KeyDown
+    Private Sub SF9KeyDown() Handles MyBase.SF9KeyDown
         Try
             ' Reset needs a selected account, since the tax category defaults below come from
             ' it.

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmZaiMsTekiyoGenponInput
     Inherits Framework.UI.TreeInputBase2
 

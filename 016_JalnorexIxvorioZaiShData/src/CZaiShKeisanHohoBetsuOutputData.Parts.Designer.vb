@@ -15,6 +15,9 @@ Option Explicit On
  Global.System.Xml.Serialization.XmlRootAttribute("CZaiShKeisanHohoBetsuOutputData"),  _
  Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
 Partial Public Class CZaiShKeisanHohoBetsuOutputData
+    Inherits Global.System.Data.DataSet
+    
+    Public Const TypeDataSetId As String = "CZaiShKeisanHohoBetsuOutputData"
     
     Private tableC_ZaiShKeisanHohoBetsuOutput As C_ZaiShKeisanHohoBetsuOutputDataTable
     
@@ -110,6 +113,68 @@ Partial Public Class CZaiShKeisanHohoBetsuOutputData
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Sub InitializeDerivedDataSet()
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As CZaiShKeisanHohoBetsuOutputData = CType(MyBase.Clone,CZaiShKeisanHohoBetsuOutputData)
+        cln.InitVars
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeTables() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeRelations() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
+        If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Me.Reset
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXml(reader)
+            If (Not (ds.Tables("C_ZaiShKeisanHohoBetsuOutput")) Is Nothing) Then
+                MyBase.Tables.Add(New C_ZaiShKeisanHohoBetsuOutputDataTable(ds.Tables("C_ZaiShKeisanHohoBetsuOutput")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXml(reader)
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Friend Overloads Sub InitVars()
         Me.InitVars(true)
     End Sub
@@ -138,11 +203,63 @@ Partial Public Class CZaiShKeisanHohoBetsuOutputData
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Function ShouldSerializeC_ZaiShKeisanHohoBetsuOutput() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
         If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
             Me.InitVars
         End If
     End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim ds As CZaiShKeisanHohoBetsuOutputData = New CZaiShKeisanHohoBetsuOutputData()
+        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+        Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+        any.Namespace = ds.Namespace
+        sequence.Items.Add(any)
+        type.Particle = sequence
+        Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+        If xs.Contains(dsSchema.TargetNamespace) Then
+            Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Try 
+                Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                dsSchema.Write(s1)
+                Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                Do While schemas.MoveNext
+                    schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                    s2.SetLength(0)
+                    schema.Write(s2)
+                    If (s1.Length = s2.Length) Then
+                        s1.Position = 0
+                        s2.Position = 0
+                        Do While ((s1.Position <> s1.Length)  _
+                                    AndAlso (s1.ReadByte = s2.ReadByte))
+                        Loop
+                        If (s1.Position = s1.Length) Then
+                            Return type
+                        End If
+                    End If
+                Loop
+            Finally
+                If (Not (s1) Is Nothing) Then
+                    s1.Close
+                End If
+                If (Not (s2) Is Nothing) Then
+                    s2.Close
+                End If
+            End Try
+        End If
+        xs.Add(dsSchema)
+        Return type
+    End Function
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub C_ZaiShKeisanHohoBetsuOutputRowChangeEventHandler(ByVal sender As Object, ByVal e As C_ZaiShKeisanHohoBetsuOutputRowChangeEvent)
@@ -154,6 +271,7 @@ Partial Public Class CZaiShKeisanHohoBetsuOutputData
      Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class C_ZaiShKeisanHohoBetsuOutputDataTable
+        Inherits Global.System.Data.TypedTableBase(Of C_ZaiShKeisanHohoBetsuOutputRow)
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -962,6 +1080,1000 @@ Partial Public Class CZaiShKeisanHohoBetsuOutputData
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event C_ZaiShKeisanHohoBetsuOutputRowDeleted As C_ZaiShKeisanHohoBetsuOutputRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Sub AddC_ZaiShKeisanHohoBetsuOutputRow(ByVal row As C_ZaiShKeisanHohoBetsuOutputRow)
+            Me.Rows.Add(row)
+        End Sub
+    End Class
+    
+    Partial Public Class C_ZaiShKeisanHohoBetsuOutputRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuZengakuKingaku2Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku2Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuZengakuKingaku2Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku2Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuZengakuKingaku3Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku3Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuZengakuKingaku3Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku3Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuZengakuKingaku4Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku4Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuZengakuKingaku4Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku4Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuZengakuKingaku5Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku5Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuZengakuKingaku5Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku5Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuZengakuKingaku6Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku6Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuZengakuKingaku6Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku6Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuZengakuKingaku7Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku7Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuZengakuKingaku7Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku7Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuZengakuKingaku8Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku8Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuZengakuKingaku8Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku8Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuZengakuKingaku9Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku9Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuZengakuKingaku9Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku9Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuZengakuKingaku10Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku10Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuZengakuKingaku10Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku10Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuZengakuKingaku11Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku11Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuZengakuKingaku11Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku11Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuZengakuKingaku12Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku12Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuZengakuKingaku12Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku12Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuZengakuKingaku13Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku13Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuZengakuKingaku13Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku13Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuZengakuKingaku14Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku14Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuZengakuKingaku14Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku14Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuZengakuKingaku15Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku15Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuZengakuKingaku15Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku15Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuZengakuKingaku16Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku16Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuZengakuKingaku16Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku16Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuZengakuKingaku17Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku17Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuZengakuKingaku17Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku17Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuZengakuKingaku18Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku18Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuZengakuKingaku18Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku18Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuZengakuKingaku19Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku19Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuZengakuKingaku19Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuKingaku19Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuZengakuUriageRate20Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuUriageRate20Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuZengakuUriageRate20Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuZengakuUriageRate20Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuKobetsuKingaku1Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku1Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuKobetsuKingaku1Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku1Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuKobetsuKingaku2Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku2Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuKobetsuKingaku2Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku2Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuKobetsuKingaku3Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku3Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuKobetsuKingaku3Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku3Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuKobetsuKingaku4Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku4Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuKobetsuKingaku4Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku4Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuKobetsuKingaku5Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku5Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuKobetsuKingaku5Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku5Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuKobetsuKingaku6Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku6Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuKobetsuKingaku6Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku6Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuKobetsuKingaku7Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku7Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuKobetsuKingaku7Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku7Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuKobetsuKingaku8Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku8Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuKobetsuKingaku8Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku8Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuKobetsuKingaku9Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku9Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuKobetsuKingaku9Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku9Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuKobetsuKingaku10Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku10Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuKobetsuKingaku10Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku10Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuKobetsuKingaku11Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku11Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuKobetsuKingaku11Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku11Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuKobetsuKingaku12Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku12Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuKobetsuKingaku12Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku12Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuKobetsuKingaku13Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku13Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuKobetsuKingaku13Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku13Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuKobetsuKingaku14Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku14Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuKobetsuKingaku14Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku14Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuKobetsuKingaku15Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku15Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuKobetsuKingaku15Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku15Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuKobetsuKingaku16Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku16Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuKobetsuKingaku16Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku16Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuKobetsuKingaku17Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku17Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuKobetsuKingaku17Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku17Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuKobetsuKingaku18Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku18Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuKobetsuKingaku18Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku18Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuKobetsuKingaku19Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku19Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuKobetsuKingaku19Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuKingaku19Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuKobetsuUriageRate20Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuUriageRate20Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuKobetsuUriageRate20Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuKobetsuUriageRate20Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuIkkatsuKingaku1Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku1Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuIkkatsuKingaku1Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku1Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuIkkatsuKingaku2Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku2Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuIkkatsuKingaku2Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku2Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuIkkatsuKingaku3Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku3Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuIkkatsuKingaku3Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku3Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuIkkatsuKingaku4Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku4Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuIkkatsuKingaku4Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku4Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuIkkatsuKingaku5Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku5Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuIkkatsuKingaku5Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku5Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuIkkatsuKingaku6Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku6Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuIkkatsuKingaku6Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku6Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuIkkatsuKingaku7Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku7Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuIkkatsuKingaku7Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku7Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuIkkatsuKingaku8Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku8Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuIkkatsuKingaku8Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku8Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuIkkatsuKingaku9Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku9Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuIkkatsuKingaku9Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku9Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuIkkatsuKingaku10Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku10Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuIkkatsuKingaku10Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku10Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuIkkatsuKingaku11Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku11Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuIkkatsuKingaku11Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku11Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuIkkatsuKingaku12Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku12Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuIkkatsuKingaku12Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku12Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuIkkatsuKingaku13Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku13Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuIkkatsuKingaku13Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku13Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuIkkatsuKingaku14Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku14Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuIkkatsuKingaku14Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku14Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuIkkatsuKingaku15Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku15Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuIkkatsuKingaku15Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku15Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuIkkatsuKingaku16Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku16Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuIkkatsuKingaku16Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku16Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuIkkatsuKingaku17Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku17Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuIkkatsuKingaku17Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku17Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuIkkatsuKingaku18Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku18Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuIkkatsuKingaku18Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku18Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuIkkatsuKingaku19Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku19Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuIkkatsuKingaku19Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuKingaku19Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHonsokuIkkatsuUriageRate20Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuUriageRate20Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHonsokuIkkatsuUriageRate20Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.HonsokuIkkatsuUriageRate20Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKaniKingaku1Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku1Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKaniKingaku1Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku1Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKaniKingaku2Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku2Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKaniKingaku2Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku2Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKaniKingaku3Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku3Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKaniKingaku3Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku3Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKaniKingaku4Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku4Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKaniKingaku4Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku4Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKaniKingaku5Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku5Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKaniKingaku5Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku5Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKaniKingaku6Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku6Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKaniKingaku6Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku6Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKaniKingaku7Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku7Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKaniKingaku7Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku7Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKaniKingaku8Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku8Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKaniKingaku8Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku8Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKaniKingaku9Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku9Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKaniKingaku9Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku9Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKaniKingaku10Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku10Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKaniKingaku10Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku10Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKaniKingaku11Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku11Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKaniKingaku11Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku11Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKaniKingaku12Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku12Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKaniKingaku12Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku12Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKaniKingaku13Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku13Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKaniKingaku13Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku13Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKaniKingaku14Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku14Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKaniKingaku14Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku14Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKaniKingaku15Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku15Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKaniKingaku15Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku15Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKaniKingaku16Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku16Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKaniKingaku16Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku16Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKaniKingaku17Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku17Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKaniKingaku17Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku17Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKaniKingaku18Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku18Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKaniKingaku18Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku18Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKaniKingaku19Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku19Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKaniKingaku19Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniKingaku19Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKaniUriageRate20Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniUriageRate20Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKaniUriageRate20Null()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.KaniUriageRate20Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsJunzuruWariaiNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.JunzuruWariaiColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetJunzuruWariaiNull()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.JunzuruWariaiColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNiwaritokureiKingakuNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.NiwaritokureiKingakuColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNiwaritokureiKingakuNull()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.NiwaritokureiKingakuColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNiwaritokureiHyojiKbnNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiShKeisanHohoBetsuOutput.NiwaritokureiHyojiKbnColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNiwaritokureiHyojiKbnNull()
+            Me(Me.tableC_ZaiShKeisanHohoBetsuOutput.NiwaritokureiHyojiKbnColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
     End Class
     
     '''<summary>

@@ -307,6 +307,13 @@ Public Class ZaiShConst
 
         Any = 999
     End Enum
+
+    ''' <summary>The period (Kikan 1 to 3) of the divided consumption-tax periods (C_ZaiDivideJudgement.Kikan).</summary>
+    Public Enum ZaiShKeisanKbn As Integer
+        Kikan1 = 1
+        Kikan2 = 2
+        Kikan3 = 3
+    End Enum
 End Class
 
 ''' <summary>

@@ -17,12 +17,12 @@ Partial Public Class frmZaiSpDenshiChoboHistoryOutput
 
     Private ReadOnly Property GetKiKbn As KiKbn
         Get
-            ' Nengetsu is returned whenever optOutputKbn1 is not checked, including when neither
+            ' Toki is returned whenever optOutputKbn1 is not checked, including when neither
             ' option is checked.
             If optOutputKbn1.Checked = False Then
-                Return KiKbn.Nengetsu
+                Return KiKbn.Toki
             Else
-                Return KiKbn.Gappi
+                Return KiKbn.Yokuki
             End If
         End Get
     End Property
@@ -320,17 +320,17 @@ Partial Public Class frmZaiSpDenshiChoboHistoryOutput
             'ユーザーコントロールに伝達
             Select Case True
                 Case optOutputKbn0.Checked
-                    uclFromOutputMonth.KiKbn = KiKbn.Nengetsu         '記号区分(年月)
-                    uclToOutputMonth.KiKbn = KiKbn.Nengetsu         '記号区分(年月)
+                    uclFromOutputMonth.KiKbn = KiKbn.Toki         '記号区分(年月)
+                    uclToOutputMonth.KiKbn = KiKbn.Toki         '記号区分(年月)
 
-                    uclFromOutputMonth.KiKbn = KiKbn.Nengetsu         '記号区分(出力月(自))
-                    uclToOutputMonth.KiKbn = KiKbn.Nengetsu         '記号区分(出力月(至))
+                    uclFromOutputMonth.KiKbn = KiKbn.Toki         '記号区分(出力月(自))
+                    uclToOutputMonth.KiKbn = KiKbn.Toki         '記号区分(出力月(至))
 
                 Case optOutputKbn1.Checked
-                    uclFromOutputMonth.KiKbn = KiKbn.Gappi         '記号区分(月)
-                    uclToOutputMonth.KiKbn = KiKbn.Gappi         '記号区分(月)
-                    uclFromOutputMonth.KiKbn = KiKbn.Gappi         '記号区分(出力月(自))
-                    uclToOutputMonth.KiKbn = KiKbn.Gappi         '記号区分(出力月(至))
+                    uclFromOutputMonth.KiKbn = KiKbn.Yokuki         '記号区分(月)
+                    uclToOutputMonth.KiKbn = KiKbn.Yokuki         '記号区分(月)
+                    uclFromOutputMonth.KiKbn = KiKbn.Yokuki         '記号区分(出力月(自))
+                    uclToOutputMonth.KiKbn = KiKbn.Yokuki         '記号区分(出力月(至))
             End Select
         Catch ex As Exception
             ShowErrorMessage("操作区分のチェックを変更時に例外が発生しました。", ex)

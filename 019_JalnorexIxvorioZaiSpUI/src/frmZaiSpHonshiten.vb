@@ -397,7 +397,7 @@ Public Class frmZaiSpHonshiten
 
                 'データの分担先制御
                 Dim conGW As New ZaiFwMenuLogicGW
-                Dim bunsanData As ZaiBunsansakiControlData
+                Dim bunsanData As ZaiBunsanControlData
                 Dim selectRows As DataRow()
 
                 bunsanData = conGW.GetBunsanControl(Me.UserContext)

@@ -139,7 +139,7 @@ Public Class frmZaiSpKaikeiDataChushutsu
             ShowHyodaiResultList()     ' 選択結果一覧リスト
 
             '月の範囲設定
-            uclExportMonth.KiKbn = ZaiFwConst.KiKbn.ToTou
+            uclExportMonth.KiKbn = ZaiFwConst.KiKbn.Toki
             ' A last-processed month of zero leaves the field empty, so CheckInputData will ask
             ' for a month.
             If initData.SaishuShoriTsukiToki <> 0 Then
@@ -812,7 +812,7 @@ Public Class frmZaiSpKaikeiDataChushutsu
                 End If
 
                 ' 該当連数から月度を算出する
-                Dim tsukiTable As CZaiTsukisuData = New ZaiFwTsukisuCalcLogicGW().GetTsukiInfo(UserContext, ZaiFwConst.KiKbn.ToTou)
+                Dim tsukiTable As CZaiTsukisuData = New ZaiFwTsukisuCalcLogicGW().GetTsukiInfo(UserContext, ZaiFwConst.KiKbn.Toki)
                 Dim tsukiRows() As CZaiTsukisuData.C_ZaiTsukisuRow = DirectCast(tsukiTable.C_ZaiTsukisu.Select(String.Format("KiKbn = 1 AND Tsukisu = {0}", tsukisu)), CZaiTsukisuData.C_ZaiTsukisuRow())
                 If (0 < tsukiRows.Length AndAlso tsukiRows(0).Tsuki <> 0) Then
                     month = tsukiRows(0).Tsuki
@@ -832,12 +832,12 @@ Public Class frmZaiSpKaikeiDataChushutsu
 
             ' 決算外だけなら決算外データの配賦
             If chk0 = True Then
-                haifu.SetBumonHaifugaku(UserContext, ZaiFwConst.KiKbn.ToTou, month, KessanFukumanai)
+                haifu.SetBumonHaifugaku(UserContext, ZaiFwConst.KiKbn.Toki, month, KessanFukumanai)
             End If
 
             ' 決算が含まれれば決算含む月度の配賦
             If chk1 = True Then
-                haifu.SetBumonHaifugaku(UserContext, ZaiFwConst.KiKbn.ToTou, month, KessanFukumu)
+                haifu.SetBumonHaifugaku(UserContext, ZaiFwConst.KiKbn.Toki, month, KessanFukumu)
             End If
 
             haifu = Nothing

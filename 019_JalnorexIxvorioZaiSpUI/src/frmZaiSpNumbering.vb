@@ -76,8 +76,8 @@ Public Class frmZaiSpNumbering
 
             ElseIf rad.Name.Equals(optKiKbn1.Name) Then
                 '翌期
-                uclFromMonth.KiKbn = ZaiFwConst.KiKbn.Yoki
-                uclToMonth.KiKbn = ZaiFwConst.KiKbn.Yoki
+                uclFromMonth.KiKbn = ZaiFwConst.KiKbn.Yokuki
+                uclToMonth.KiKbn = ZaiFwConst.KiKbn.Yokuki
 
             End If
 
@@ -250,7 +250,7 @@ Public Class frmZaiSpNumbering
 
             ElseIf optKiKbn1.Checked Then
 
-                kiKbn = ZaiFwConst.KiKbn.Yoki
+                kiKbn = ZaiFwConst.KiKbn.Yokuki
 
             End If
 
@@ -367,7 +367,7 @@ Public Class frmZaiSpNumbering
         If optKiKbn0.Checked Then
             kiKbn = ZaiFwConst.KiKbn.Toki
         ElseIf optKiKbn1.Checked Then
-            kiKbn = ZaiFwConst.KiKbn.Yoki
+            kiKbn = ZaiFwConst.KiKbn.Yokuki
         End If
 
 

@@ -170,10 +170,10 @@ Public Class ZaiBmMotochoOutputEdit
                 ' without title or client fields.
                 If localHeader.Length Then
                     '項目の設定
-                    report.Text("Title") = localHeader(0).Title
-                    report.Text("KomonsakiID") = localHeader(0).KomonsakiCode      'フォーム部分の４行目　顧問先コード用
-                    report.Text("KomonsakiName") = localHeader(0).KomonsakiName    'フォーム部分の４行目　顧問先名用
-                    report.Text("Page") = 1
+                    report.Text("Title", localHeader(0).Title)
+                    report.Text("KomonsakiID", localHeader(0).KomonsakiCode)      'フォーム部分の４行目　顧問先コード用
+                    report.Text("KomonsakiName", localHeader(0).KomonsakiName)    'フォーム部分の４行目　顧問先名用
+                    report.Text("Page", 1)
                 End If
             Finally
                 '例外が発生したとしても、Openしたレポートは必ずCloseする。
@@ -226,10 +226,10 @@ Public Class ZaiBmMotochoOutputEdit
                                 ' headings and uses a single full-width space as footer
                                 ' instead of a header footer.
                                 report.LayerSet("A")
-                                report.Visible("lblDenNumber1") = False
-                                report.Visible("lblDenNumber2") = False
-                                report.Visible("lblIchirenNumber") = False
-                                report.Text("PageFooter") = "　"
+                                report.Visible("lblDenNumber1", False)
+                                report.Visible("lblDenNumber2", False)
+                                report.Visible("lblIchirenNumber", False)
+                                report.Text("PageFooter", "　")
                                 report.FormClose()
                             End If
                             kintenOutputPage = 1
@@ -284,45 +284,45 @@ Public Class ZaiBmMotochoOutputEdit
                     SetBoldAll(report)
 
                     '項目の設定
-                    report.Text("Title") = row.Title
-                    report.Text("KomonsakiID") = row.KomonsakiCode      'フォーム部分の４行目　顧問先コード用
-                    report.Text("KomonsakiName") = row.KomonsakiName    'フォーム部分の４行目　顧問先名用
+                    report.Text("Title", row.Title)
+                    report.Text("KomonsakiID", row.KomonsakiCode)      'フォーム部分の４行目　顧問先コード用
+                    report.Text("KomonsakiName", row.KomonsakiName)    'フォーム部分の４行目　顧問先名用
 
                     'ヘッダーのところ
-                    report.Visible("lblDenNumber1") = Not isDenshiChoboShiyoKbn
+                    report.Visible("lblDenNumber1", Not isDenshiChoboShiyoKbn)
                     ' Voucher numbers go to DenpyoNumber2 and IchirenNumber when this flag is
                     ' on, and to DenpyoNumber otherwise. The headings are toggled to match.
-                    report.Visible("lblDenNumber2") = isDenshiChoboShiyoKbn
-                    report.Visible("lblIchirenNumber") = isDenshiChoboShiyoKbn
+                    report.Visible("lblDenNumber2", isDenshiChoboShiyoKbn)
+                    report.Visible("lblIchirenNumber", isDenshiChoboShiyoKbn)
 
                     ' When the detail display flag is off, the tax category name goes into its
                     ' own field between separate bracket fields. When it is on, the brackets
                     ' are built into a single text.
                     If row.KazeiKbnShosaiDispKbn = False Then
-                        report.Text("KazeiKbnHyojiName1") = row.KazeiKbnName
+                        report.Text("KazeiKbnHyojiName1", row.KazeiKbnName)
 
                         If row.KazeiKbnName.Equals(String.Empty) = False Then
-                            report.Text("KazeiKbnHyojiKakko1") = "["
-                            report.Text("KazeiKbnHyojiKakko2") = "]"
+                            report.Text("KazeiKbnHyojiKakko1", "[")
+                            report.Text("KazeiKbnHyojiKakko2", "]")
                         Else
-                            report.Text("KazeiKbnHyojiKakko1") = ""
-                            report.Text("KazeiKbnHyojiKakko2") = ""
+                            report.Text("KazeiKbnHyojiKakko1", "")
+                            report.Text("KazeiKbnHyojiKakko2", "")
                         End If
                     Else
                         If row.KazeiKbnName.Equals(String.Empty) = False Then
-                            report.Text("KazeiKbnShosai") = String.Format("[{0}]", row.KazeiKbnName)
+                            report.Text("KazeiKbnShosai", String.Format("[{0}]", row.KazeiKbnName))
                         Else
-                            report.Text("KazeiKbnShosai") = ""
+                            report.Text("KazeiKbnShosai", "")
                         End If
                     End If
 
-                    report.Text("KanjoKamokuCode") = row.KamokuCode
-                    report.Text("KanjoKamokuName") = row.KamokuHyojiName
-                    report.Text("Page") = row.Page
-                    report.Text("Kamoku") = row.Bunrui  '分類
-                    report.Text("KamokuCode(2)") = row.BunruiCode  '分類ｺｰﾄﾞ
-                    report.Text("KamokuName(3)") = row.BunruiHyojiName  '分類補助科目名
-                    report.Text("FromJigyoNendoNen") = ReplaceGannen(row.Nen)
+                    report.Text("KanjoKamokuCode", row.KamokuCode)
+                    report.Text("KanjoKamokuName", row.KamokuHyojiName)
+                    report.Text("Page", row.Page)
+                    report.Text("Kamoku", row.Bunrui)  '分類
+                    report.Text("KamokuCode(2)", row.BunruiCode)  '分類ｺｰﾄﾞ
+                    report.Text("KamokuName(3)", row.BunruiHyojiName)  '分類補助科目名
+                    report.Text("FromJigyoNendoNen", ReplaceGannen(row.Nen))
 
                     '行データ
                     Dim localLines As CZaiMotochoMeisaiData.C_ZaiMotochoMeisaiRow() = _
@@ -354,19 +354,19 @@ Public Class ZaiBmMotochoOutputEdit
                         '行番号の文字列化
                         Dim rowStr As String = meisaiRow.Row.ToString
 
-                        report.Text("DenpyoDate(" & rowStr & ")") = meisaiRow.Tsukihi '月日
+                        report.Text("DenpyoDate(" & rowStr & ")", meisaiRow.Tsukihi) '月日
 
                         If isDenshiChoboShiyoKbn = False Then
                             '伝票番号
-                            report.Text("DenpyoNumber(" & rowStr & ")") = _
-                                    Strings.RSetFormat(meisaiRow.DenpyoNumber, "######", 6)
+                            report.Text("DenpyoNumber(" & rowStr & ")", _
+                                    Strings.RSetFormat(meisaiRow.DenpyoNumber, "######", 6))
                         Else
                             '伝票番号
-                            report.Text("DenpyoNumber2(" & rowStr & ")") = _
-                                    Strings.RSetFormat(meisaiRow.DenpyoNumber, "######", 6)
+                            report.Text("DenpyoNumber2(" & rowStr & ")", _
+                                    Strings.RSetFormat(meisaiRow.DenpyoNumber, "######", 6))
                             '一連
-                            report.Text("IchirenNumber(" & rowStr & ")") = _
-                                    Strings.RSetFormat(meisaiRow.SerialNumber, "######", 6)
+                            report.Text("IchirenNumber(" & rowStr & ")", _
+                                    Strings.RSetFormat(meisaiRow.SerialNumber, "######", 6))
                         End If
 
                         ' Exactly one of the four blocks below writes each line. Pair 1/5 is
@@ -375,56 +375,56 @@ Public Class ZaiBmMotochoOutputEdit
                         If isAiteHojoName = True Then
                             If isAiteBumonCode = True Then
                                 ' The code is right-aligned in 4 characters, then trimmed.
-                                report.Text("KanjoKamokuCode1(" & rowStr & ")") = _
-                                        Strings.RSetFormat(meisaiRow.KamokuCode, "####", 4).Trim
-                                report.Text("KanjoKamokuName1(" & rowStr & ")") = meisaiRow.KamokuHyojiName
-                                report.Text("KanjoKamokuName5(" & rowStr & ")") = meisaiRow.KamokuHyojiName
-                                report.Text("BumonCode1(" & rowStr & ")") = meisaiRow.AiteBumonCode '借方部門コード
-                                report.Text("BumonCode5(" & rowStr & ")") = meisaiRow.AiteBumonCode '貸方部門コード
-                                report.Text("HojoKamokuCode1(" & rowStr & ")") = meisaiRow.HojoCode  '借方補助科目コード
-                                report.Text("HojoKamokuName1(" & rowStr & ")") = meisaiRow.HojoHyojiName  '借方補助科目名
-                                report.Text("HojoKamokuName5(" & rowStr & ")") = meisaiRow.HojoHyojiName  '貸方補助科目名
+                                report.Text("KanjoKamokuCode1(" & rowStr & ")", _
+                                        Strings.RSetFormat(meisaiRow.KamokuCode, "####", 4).Trim)
+                                report.Text("KanjoKamokuName1(" & rowStr & ")", meisaiRow.KamokuHyojiName)
+                                report.Text("KanjoKamokuName5(" & rowStr & ")", meisaiRow.KamokuHyojiName)
+                                report.Text("BumonCode1(" & rowStr & ")", meisaiRow.AiteBumonCode) '借方部門コード
+                                report.Text("BumonCode5(" & rowStr & ")", meisaiRow.AiteBumonCode) '貸方部門コード
+                                report.Text("HojoKamokuCode1(" & rowStr & ")", meisaiRow.HojoCode)  '借方補助科目コード
+                                report.Text("HojoKamokuName1(" & rowStr & ")", meisaiRow.HojoHyojiName)  '借方補助科目名
+                                report.Text("HojoKamokuName5(" & rowStr & ")", meisaiRow.HojoHyojiName)  '貸方補助科目名
                             End If
                         End If
 
                         If isAiteHojoName = False Then
                             If isAiteBumonCode = True Then
-                                report.Text("KanjoKamokuCode2(" & rowStr & ")") = _
-                                        Strings.RSetFormat(meisaiRow.KamokuCode, "####", 4).Trim
-                                report.Text("KanjoKamokuName2(" & rowStr & ")") = meisaiRow.KamokuHyojiName
-                                report.Text("KanjoKamokuName6(" & rowStr & ")") = meisaiRow.KamokuHyojiName
-                                report.Text("BumonCode2(" & rowStr & ")") = meisaiRow.AiteBumonCode '借方部門コード 
-                                report.Text("BumonCode6(" & rowStr & ")") = meisaiRow.AiteBumonCode '貸方部門コード
+                                report.Text("KanjoKamokuCode2(" & rowStr & ")", _
+                                        Strings.RSetFormat(meisaiRow.KamokuCode, "####", 4).Trim)
+                                report.Text("KanjoKamokuName2(" & rowStr & ")", meisaiRow.KamokuHyojiName)
+                                report.Text("KanjoKamokuName6(" & rowStr & ")", meisaiRow.KamokuHyojiName)
+                                report.Text("BumonCode2(" & rowStr & ")", meisaiRow.AiteBumonCode) '借方部門コード 
+                                report.Text("BumonCode6(" & rowStr & ")", meisaiRow.AiteBumonCode) '貸方部門コード
                             End If
                         End If
 
 
                         If isAiteHojoName = True AndAlso isAiteBumonCode = False Then
-                            report.Text("KanjoKamokuCode3(" & rowStr & ")") = _
-                                        Strings.RSetFormat(meisaiRow.KamokuCode, "####", 4).Trim
-                            report.Text("KanjoKamokuName3(" & rowStr & ")") = meisaiRow.KamokuHyojiName
-                            report.Text("KanjoKamokuName7(" & rowStr & ")") = meisaiRow.KamokuHyojiName
-                            report.Text("HojoKamokuCode3(" & rowStr & ")") = meisaiRow.HojoCode '借方補助科目コード
-                            report.Text("HojoKamokuName3(" & rowStr & ")") = meisaiRow.HojoHyojiName '借方補助科目名
-                            report.Text("HojoKamokuName7(" & rowStr & ")") = meisaiRow.HojoHyojiName '貸方補助科目名
+                            report.Text("KanjoKamokuCode3(" & rowStr & ")", _
+                                        Strings.RSetFormat(meisaiRow.KamokuCode, "####", 4).Trim)
+                            report.Text("KanjoKamokuName3(" & rowStr & ")", meisaiRow.KamokuHyojiName)
+                            report.Text("KanjoKamokuName7(" & rowStr & ")", meisaiRow.KamokuHyojiName)
+                            report.Text("HojoKamokuCode3(" & rowStr & ")", meisaiRow.HojoCode) '借方補助科目コード
+                            report.Text("HojoKamokuName3(" & rowStr & ")", meisaiRow.HojoHyojiName) '借方補助科目名
+                            report.Text("HojoKamokuName7(" & rowStr & ")", meisaiRow.HojoHyojiName) '貸方補助科目名
                         End If
 
 
                         If isAiteHojoName = False AndAlso isAiteBumonCode = False Then
-                            report.Text("KanjoKamokuCode4(" & rowStr & ")") = _
-                                        Strings.RSetFormat(meisaiRow.KamokuCode, "####", 4).Trim
-                            report.Text("KanjoKamokuName4(" & rowStr & ")") = meisaiRow.KamokuHyojiName
-                            report.Text("KanjoKamokuName8(" & rowStr & ")") = meisaiRow.KamokuHyojiName
+                            report.Text("KanjoKamokuCode4(" & rowStr & ")", _
+                                        Strings.RSetFormat(meisaiRow.KamokuCode, "####", 4).Trim)
+                            report.Text("KanjoKamokuName4(" & rowStr & ")", meisaiRow.KamokuHyojiName)
+                            report.Text("KanjoKamokuName8(" & rowStr & ")", meisaiRow.KamokuHyojiName)
                         End If
 
                         '摘要
-                        report.Text("Tekiyo(" & rowStr & ")") = meisaiRow.Tekiyo    '摘要１
+                        report.Text("Tekiyo(" & rowStr & ")", meisaiRow.Tekiyo)    '摘要１
 
                         '補助　内税とか外税とか消費税のソレ
 
                         If outputStyleRow.MotoShohizeiOutputKbn = True Then
-                            report.Text("Jodan(" & rowStr & ")") = meisaiRow.JiJodanInputKazeiKbnName
-                            report.Text("ZeiritsuKbn(" & rowStr & ")") = meisaiRow.JiGedanZeiritsuKbnName
+                            report.Text("Jodan(" & rowStr & ")", meisaiRow.JiJodanInputKazeiKbnName)
+                            report.Text("ZeiritsuKbn(" & rowStr & ")", meisaiRow.JiGedanZeiritsuKbnName)
                         End If
 
                         '借方・貸方・残高は数値なのでFixed
@@ -436,13 +436,13 @@ Public Class ZaiBmMotochoOutputEdit
                             If meisaiRow.IsKariShohizeiKingakuNull = False AndAlso isShowShohizeiKingaku <> False Then
                                 ' setItemName picks the normal, "_M" or "_S" amount control,
                                 ' chosen once from the largest amount in the whole report.
-                                report.Text("KariKingakuU(" & rowStr & ")" & setItemName) = _
-                                        Strings.RSetFormat(meisaiRow.KariKingaku, "####,###,###,##0", 16, 詳細付箋科目表示共通区分)
-                                report.Text("KariKingaku(" & rowStr & ")" & setItemName) = _
-                                        RSetFormatWithBrackets(meisaiRow.KariShohizeiKingaku, "####,###,###,##0", 18, 詳細付箋科目表示共通区分)
+                                report.Text("KariKingakuU(" & rowStr & ")" & setItemName, _
+                                        Strings.RSetFormat(meisaiRow.KariKingaku, "####,###,###,##0", 16, 詳細付箋科目表示共通区分))
+                                report.Text("KariKingaku(" & rowStr & ")" & setItemName, _
+                                        RSetFormatWithBrackets(meisaiRow.KariShohizeiKingaku, "####,###,###,##0", 18, 詳細付箋科目表示共通区分))
                             Else
-                                report.Text("KariKingaku(" & rowStr & ")" & setItemName) = _
-                                        Strings.RSetFormat(meisaiRow.KariKingaku, "####,###,###,##0", 16, 詳細付箋科目表示共通区分)
+                                report.Text("KariKingaku(" & rowStr & ")" & setItemName, _
+                                        Strings.RSetFormat(meisaiRow.KariKingaku, "####,###,###,##0", 16, 詳細付箋科目表示共通区分))
                             End If
 
 
@@ -450,38 +450,38 @@ Public Class ZaiBmMotochoOutputEdit
                             ' side: a debit amount fills the Kashi name, and a credit amount
                             ' fills the Kari name.
                             If meisaiRow.Syubetsu = 10 Then
-                                report.Text("KashiInvoceAddName(" & rowStr & ")") = meisaiRow.JiInvoceAddName
+                                report.Text("KashiInvoceAddName(" & rowStr & ")", meisaiRow.JiInvoceAddName)
                             End If
                         End If
 
                         If meisaiRow.IsKashiKingakuNull = False Then
                             If meisaiRow.IsKashiShohizeiKingakuNull = False AndAlso isShowShohizeiKingaku <> False Then
-                                report.Text("KashiKingakuU(" & rowStr & ")" & setItemName) = _
-                                        Strings.RSetFormat(meisaiRow.KashiKingaku, "####,###,###,##0", 16, 詳細付箋科目表示共通区分)
-                                report.Text("KashiKingaku(" & rowStr & ")" & setItemName) = _
-                                        RSetFormatWithBrackets(meisaiRow.KashiShohizeiKingaku, "####,###,###,##0", 18, 詳細付箋科目表示共通区分)
+                                report.Text("KashiKingakuU(" & rowStr & ")" & setItemName, _
+                                        Strings.RSetFormat(meisaiRow.KashiKingaku, "####,###,###,##0", 16, 詳細付箋科目表示共通区分))
+                                report.Text("KashiKingaku(" & rowStr & ")" & setItemName, _
+                                        RSetFormatWithBrackets(meisaiRow.KashiShohizeiKingaku, "####,###,###,##0", 18, 詳細付箋科目表示共通区分))
                             Else
-                                report.Text("KashiKingaku(" & rowStr & ")" & setItemName) = _
-                                        Strings.RSetFormat(meisaiRow.KashiKingaku, "####,###,###,##0", 16, 詳細付箋科目表示共通区分)
+                                report.Text("KashiKingaku(" & rowStr & ")" & setItemName, _
+                                        Strings.RSetFormat(meisaiRow.KashiKingaku, "####,###,###,##0", 16, 詳細付箋科目表示共通区分))
                             End If
 
 
                             If meisaiRow.Syubetsu = 10 Then
-                                report.Text("KariInvoceAddName(" & rowStr & ")") = meisaiRow.JiInvoceAddName
+                                report.Text("KariInvoceAddName(" & rowStr & ")", meisaiRow.JiInvoceAddName)
                             End If
                         End If
 
                         If meisaiRow.IsZandakaNull = False Then
-                            report.Text("Zandaka(" & rowStr & ")" & setItemName) = _
-                                Strings.RSetFormat(meisaiRow.Zandaka, "####,###,###,##0", 16, 詳細付箋科目表示共通区分)
+                            report.Text("Zandaka(" & rowStr & ")" & setItemName, _
+                                Strings.RSetFormat(meisaiRow.Zandaka, "####,###,###,##0", 16, 詳細付箋科目表示共通区分))
                         End If
 
                         'レンジ
-                        report.Text("Rangai(" & rowStr & ")") = meisaiRow.AnMatchKbn
+                        report.Text("Rangai(" & rowStr & ")", meisaiRow.AnMatchKbn)
                     Next
 
                     'ページの終わり
-                    report.Text("PageFooter") = row.Footer
+                    report.Text("PageFooter", row.Footer)
                 Finally
                     If formOpen Then
                         '例外が発生したとしても、Openしたレポートは必ずCloseする。
@@ -504,10 +504,10 @@ Public Class ZaiBmMotochoOutputEdit
                 'フォームを開く
                 report.FormOpen(localPaperSetting, True)
                 report.LayerSet("A")
-                report.Visible("lblDenNumber1") = False
-                report.Visible("lblDenNumber2") = False
-                report.Visible("lblIchirenNumber") = False
-                report.Text("PageFooter") = "　"
+                report.Visible("lblDenNumber1", False)
+                report.Visible("lblDenNumber2", False)
+                report.Visible("lblIchirenNumber", False)
+                report.Text("PageFooter", "　")
                 report.FormClose()
                 '出力先が画面の場合、両面印刷の時に両面白紙出力されるか確認し、両面白紙印刷する場合の時の処理　終了
             End If

@@ -38,8 +38,8 @@ Public Class ZaiBmRengetsuOutputFormEigyoEdit
         ' Header and detail sets are taken at the same HairetsuNumber, so both lists must hold
         ' that index. An index out of range fails here, before the form is opened.
         eigyoFormResultData = info.Customize
-        rengetsuOutputFormEigyoDs = eigyoFormResultData.RengetsuOutputFormHeaderDs.Item(eigyoFormResultData.HairetsuNumber)
-        rengetsuOutputFormEigyoMeisaiDs = eigyoFormResultData.RengetsuOutputFormMeisaiDs.Item(eigyoFormResultData.HairetsuNumber)
+        rengetsuOutputFormEigyoDs = eigyoFormResultData.RengetsuOutputFormHeaderDs(eigyoFormResultData.HairetsuNumber)
+        rengetsuOutputFormEigyoMeisaiDs = eigyoFormResultData.RengetsuOutputFormMeisaiDs(eigyoFormResultData.HairetsuNumber)
         Dim strForm As String = Form
         Dim strLayerName As String = "A,B"
         Dim outputStyleFlg As Boolean

@@ -505,7 +505,7 @@ Partial Public Class CZaiOutputTsukisuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiOutputTsukisuRow(ByVal Tsuki As Integer, ByVal SortNumber As Integer, ByVal ShiwakeInputUmu As String, ByVal KikanFromEra As String, ByVal KikanFromYear As Integer, ByVal KikanFromMonth As Integer, ByVal KikanFromDay As Integer, ByVal KikanToEra As String, ByVal KikanToYear As String, ByVal KikanToMonth As String, ByVal KikanTo As String, ByVal Tsukisu As Integer, ByVal KikanToDay As Integer, ByVal YukoKbn As String, ByVal KiKbn As String, ByVal KikanFrom As String) As C_ZaiOutputTsukisuRow
+        Public Overloads Function AddC_ZaiOutputTsukisuRow(ByVal Tsuki As Integer, ByVal SortNumber As Integer, ByVal ShiwakeInputUmu As String, ByVal KikanFromEra As String, ByVal KikanFromYear As Integer, ByVal KikanFromMonth As Integer, ByVal KikanFromDay As Integer, ByVal KikanToEra As String, ByVal KikanToYear As String, ByVal KikanToMonth As String, ByVal KikanTo As Date, ByVal Tsukisu As Integer, ByVal KikanToDay As Integer, ByVal YukoKbn As String, ByVal KiKbn As String, ByVal KikanFrom As Date) As C_ZaiOutputTsukisuRow
             Dim rowC_ZaiOutputTsukisuRow As C_ZaiOutputTsukisuRow = CType(Me.NewRow,C_ZaiOutputTsukisuRow)
             Dim columnValuesArray() As Object = New Object() {Tsuki, SortNumber, ShiwakeInputUmu, KikanFromEra, KikanFromYear, KikanFromMonth, KikanFromDay, KikanToEra, KikanToYear, KikanToMonth, KikanTo, Tsukisu, KikanToDay, YukoKbn, KiKbn, KikanFrom}
             rowC_ZaiOutputTsukisuRow.ItemArray = columnValuesArray
@@ -577,7 +577,7 @@ Partial Public Class CZaiOutputTsukisuData
             MyBase.Columns.Add(Me.columnKikanToYear)
             Me.columnKikanToMonth = New Global.System.Data.DataColumn("KikanToMonth", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKikanToMonth)
-            Me.columnKikanTo = New Global.System.Data.DataColumn("KikanTo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKikanTo = New Global.System.Data.DataColumn("KikanTo", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKikanTo)
             Me.columnTsukisu = New Global.System.Data.DataColumn("Tsukisu", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsukisu)
@@ -587,7 +587,7 @@ Partial Public Class CZaiOutputTsukisuData
             MyBase.Columns.Add(Me.columnYukoKbn)
             Me.columnKiKbn = New Global.System.Data.DataColumn("KiKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKiKbn)
-            Me.columnKikanFrom = New Global.System.Data.DataColumn("KikanFrom", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKikanFrom = New Global.System.Data.DataColumn("KikanFrom", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKikanFrom)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnKiKbn, Me.columnTsukisu}, true))
             Me.columnKiKbn.AllowDBNull = false
@@ -983,10 +983,10 @@ Partial Public Class CZaiOutputTsukisuData
             End Set
         End Property
         
-        Public Property KikanTo() As String
+        Public Property KikanTo() As Date
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiOutputTsukisu.KikanToColumn.ColumnName))
+                    Return CType(Me(Me.tableC_ZaiOutputTsukisu.KikanToColumn.ColumnName),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiOutputTsukisu' にある列 'KikanTo' の値は DBNull です。", e)
                 End Try
@@ -1095,10 +1095,10 @@ Partial Public Class CZaiOutputTsukisuData
             End Set
         End Property
         
-        Public Property KikanFrom() As String
+        Public Property KikanFrom() As Date
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiOutputTsukisu.KikanFromColumn.ColumnName))
+                    Return CType(Me(Me.tableC_ZaiOutputTsukisu.KikanFromColumn.ColumnName),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiOutputTsukisu' にある列 'KikanFrom' の値は DBNull です。", e)
                 End Try

@@ -277,6 +277,26 @@ Partial Public Class ZaiShKeisanHohoBetsuOutputCreateLogic : Inherits BusinessLo
         Komoku18 = 17
         Komoku19 = 18
         Komoku20 = 19
+        Uriage = 0
+        HachuGaku = 1
+        ShiireSaiagi = 2
+        TaikaHenkanGaku = 3
+        ShiireSaiagiTaikaHenkan = 4
+        ShukeiUriage = 5
+        ShukeiShiire = 6
+        HanteiWariai = 7
+        KazeiUriage = 8
+        UriageShohizei = 9
+        UriageShohizeiGoukei = 10
+        ShiireShoheizeeGoukei = 11
+        ShiireSaiagiGoukei = 12
+        KashidaoreZeigaku = 13
+        UriageShohiezeiKei = 14
+        KazeiTsuuka = 15
+        KazeiCard = 16
+        UriageGoukeiZougen = 17
+        HikazeiUriage = 18
+        SosaiBaikyaku = 19
     End Enum
 
     Private Enum ReCalcR01Y10MShohizeiKey As Integer

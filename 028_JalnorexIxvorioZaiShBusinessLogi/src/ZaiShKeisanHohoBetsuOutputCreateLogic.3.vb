@@ -244,8 +244,8 @@ Partial Public Class ZaiShKeisanHohoBetsuOutputCreateLogic
             calcKekkaList(row, CalcKekkaIndex2.ShiireSaiagiGoukei) = _
                 NullReplace.NDec(shinkokushoIppanDr("IppanKingaku2")) + NullReplace.NDec(shinkokushoIppanDr("IppanKingaku3")) _
                  - NullReplace.NDec(shinkokushoIppanDr("IppanKingaku7")) _
-                 + calcKekkaList(row, CalcKekkaIndex2.UriageShohizei) _
-                 - NullReplace.NDec(shinkokushoIppanDr("IppanKingaku4"))
+                 - calcKekkaList(row, CalcKekkaIndex2.UriageShohizei) _
+                 + NullReplace.NDec(shinkokushoIppanDr("IppanKingaku4"))
         End If
 
         ' This round-down must come before the 25% portion below, which is derived from the
@@ -372,8 +372,8 @@ Partial Public Class ZaiShKeisanHohoBetsuOutputCreateLogic
             calcKekkaList(row, CalcKekkaIndex2.ShiireSaiagiGoukei) = _
                NullReplace.NDec(shinkokushoIppanDr("IppanKingaku2")) + NullReplace.NDec(shinkokushoIppanDr("IppanKingaku3")) _
                 - NullReplace.NDec(shinkokushoIppanDr("IppanKingaku7")) _
-                + calcKekkaList(row, CalcKekkaIndex2.UriageShohizei) _
-                - NullReplace.NDec(shinkokushoIppanDr("IppanKingaku4"))
+                - calcKekkaList(row, CalcKekkaIndex2.UriageShohizei) _
+                + NullReplace.NDec(shinkokushoIppanDr("IppanKingaku4"))
         End If
 
         calcKekkaList(row, CalcKekkaIndex2.ShiireSaiagiGoukei) _

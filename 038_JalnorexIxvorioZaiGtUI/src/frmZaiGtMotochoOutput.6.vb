@@ -13,18 +13,6 @@ Partial Public Class frmZaiGtMotochoOutput
 
 #Region "プロパティ宣言"
 
-    ''' <summary>期中残高</summary>
-    Private Property TokiZandaka() As Zai.Fw2.Data.CZaiKamokuZandakaData
-
-    ''' <summary> 期明残高</summary>
-    Private Property YokukiZandaka() As Zai.Fw2.Data.CZaiKamokuZandakaData
-
-    ''' <summary> 期中補助残高</summary>
-    Private Property TokiHojoZandaka() As Zai.Fw2.Data.CZaiKamokuZandakaData
-
-    ''' <summary> 期明補助残高</summary>
-    Private Property YokukiHojoZandaka() As Zai.Fw2.Data.CZaiKamokuZandakaData
-
 #End Region
 
 #Region "共有メソッド宣言"

@@ -21,11 +21,7 @@ Partial Public Class frmZaiGtShisanhyoOutput
     Private Const REPORTCLASSKANJOSHIKISHISANHYOHAKUSHI As String = "ZaiGtKanjoshikiShisanhyoOutputEditControl"
     Private Const REPORTCLASSHOKOKUSHIKISHISANHYOHAKUSHI As String = "ZaiGtHokokushikiShisanhyoOutputEditControl"
 
-    ''' <summary>試算表印刷データ</summary>
-    Friend Property ResultData As ZaiGtShisanhyoOutputResultData
 
-    '精算表・試算表の区分
-    Private Property ChohyoType As ShisanSeisanKubun
 
 #Region "イベント"
     ''' <summary>

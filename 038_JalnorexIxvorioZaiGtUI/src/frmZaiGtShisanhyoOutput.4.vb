@@ -14,7 +14,6 @@ Partial Public Class frmZaiGtShisanhyoOutput
         SeisanHyo
     End Enum
 
-    Private Property ChohyoType As ShisanSeisanKubun
 
     ''' <summary>
     ''' Returns True only when every check passes, and False after showing the message for the first

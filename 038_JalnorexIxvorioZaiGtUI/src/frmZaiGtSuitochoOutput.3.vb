@@ -611,7 +611,7 @@ Partial Public Class frmZaiGtSuitochoOutput
             ' run even when ShowProgress was never called. CloseProgress also runs a second
             ' time after the normal path has already closed the form.
             MyBase.CloseProgress()
-            Me.SetFunctionKey()
+            Me.SetFunctionKey(True)
         End Try
     End Sub
 

@@ -56,6 +56,14 @@ Public Class ZaiPjBasicInfoResultDac
         selectSQL.Append("    i.KanseiSetteiKbn, ")
         selectSQL.Append("    i.KanseiDate, ")
         selectSQL.Append("    i.KanseiDateKessanKbn, ")
+        ' 完成月（ZaiFwPjCalcDac と同じ数え方）：完成日なし・年度の後は 99、年度の前は 0、決算完成は 13、
+        ' 当期（KiKbn 1）の月はその月数、翌期（KiKbn 0）の月は月数 + 13
+        selectSQL.Append("    CASE WHEN i.KanseiDate IS NULL THEN 99 ")
+        selectSQL.Append("    ELSE ISNULL((SELECT MIN(CASE WHEN i.KanseiDateKessanKbn = 1 THEN 13 WHEN t.KiKbn = 1 THEN t.Tsukisu ELSE t.Tsukisu + 13 END) ")
+        selectSQL.Append("                   FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, 1) AS t ")
+        selectSQL.Append("                  WHERE t.Tsukisu <> 13 AND i.KanseiDate BETWEEN t.KikanFrom AND t.KikanTo), ")
+        selectSQL.Append("                CASE WHEN i.KanseiDate < (SELECT MIN(t.KikanFrom) FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, 1) AS t WHERE t.KiKbn = 1) ")
+        selectSQL.Append("                     THEN 0 ELSE 99 END) END AS KanseiTsukisu, ")
         selectSQL.Append("    i.FurikaeKbn, ")
         selectSQL.Append("    i.KanseiDeleteKbn ")
         selectSQL.Append("FROM M_CmmZaiKomonsakiBumonInfo b ")

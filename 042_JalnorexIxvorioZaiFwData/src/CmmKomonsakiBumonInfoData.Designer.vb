@@ -279,6 +279,12 @@ Partial Public Class CmmKomonsakiBumonInfoData
         
         Private columnBumonCode As Global.System.Data.DataColumn
         
+        Private columnBumonName As Global.System.Data.DataColumn
+        
+        Private columnBumonLevel As Global.System.Data.DataColumn
+        
+        Private columnCommonhiBumon As Global.System.Data.DataColumn
+        
         Private columnRowVersion As Global.System.Data.DataColumn
         
         Private columnLastUpdateUserID As Global.System.Data.DataColumn
@@ -346,6 +352,30 @@ Partial Public Class CmmKomonsakiBumonInfoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property BumonNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBumonName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property BumonLevelColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBumonLevel
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CommonhiBumonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCommonhiBumon
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property RowVersionColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnRowVersion
@@ -405,9 +435,9 @@ Partial Public Class CmmKomonsakiBumonInfoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_CmmKomonsakiBumonInfoRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal BumonCode As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_CmmKomonsakiBumonInfoRow
+        Public Overloads Function AddM_CmmKomonsakiBumonInfoRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal BumonCode As String, ByVal BumonName As String, ByVal BumonLevel As String, ByVal CommonhiBumon As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_CmmKomonsakiBumonInfoRow
             Dim rowM_CmmKomonsakiBumonInfoRow As M_CmmKomonsakiBumonInfoRow = CType(Me.NewRow,M_CmmKomonsakiBumonInfoRow)
-            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, BumonCode, RowVersion, LastUpdateUserID, LastUpdateTime}
+            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, BumonCode, BumonName, BumonLevel, CommonhiBumon, RowVersion, LastUpdateUserID, LastUpdateTime}
             rowM_CmmKomonsakiBumonInfoRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowM_CmmKomonsakiBumonInfoRow)
             Return rowM_CmmKomonsakiBumonInfoRow
@@ -433,6 +463,9 @@ Partial Public Class CmmKomonsakiBumonInfoData
             Me.columnJimushoID = MyBase.Columns("JimushoID")
             Me.columnNaibuID = MyBase.Columns("NaibuID")
             Me.columnBumonCode = MyBase.Columns("BumonCode")
+            Me.columnBumonName = MyBase.Columns("BumonName")
+            Me.columnBumonLevel = MyBase.Columns("BumonLevel")
+            Me.columnCommonhiBumon = MyBase.Columns("CommonhiBumon")
             Me.columnRowVersion = MyBase.Columns("RowVersion")
             Me.columnLastUpdateUserID = MyBase.Columns("LastUpdateUserID")
             Me.columnLastUpdateTime = MyBase.Columns("LastUpdateTime")
@@ -447,6 +480,12 @@ Partial Public Class CmmKomonsakiBumonInfoData
             MyBase.Columns.Add(Me.columnNaibuID)
             Me.columnBumonCode = New Global.System.Data.DataColumn("BumonCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBumonCode)
+            Me.columnBumonName = New Global.System.Data.DataColumn("BumonName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBumonName)
+            Me.columnBumonLevel = New Global.System.Data.DataColumn("BumonLevel", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBumonLevel)
+            Me.columnCommonhiBumon = New Global.System.Data.DataColumn("CommonhiBumon", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCommonhiBumon)
             Me.columnRowVersion = New Global.System.Data.DataColumn("RowVersion", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRowVersion)
             Me.columnLastUpdateUserID = New Global.System.Data.DataColumn("LastUpdateUserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -667,6 +706,78 @@ Partial Public Class CmmKomonsakiBumonInfoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NBumonName() As Object
+            Get
+                Return Me(Me.tableM_CmmKomonsakiBumonInfo.BumonNameColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_CmmKomonsakiBumonInfo.BumonNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property BumonName() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_CmmKomonsakiBumonInfo.BumonNameColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_CmmKomonsakiBumonInfo' にある列 'BumonName' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_CmmKomonsakiBumonInfo.BumonNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NBumonLevel() As Object
+            Get
+                Return Me(Me.tableM_CmmKomonsakiBumonInfo.BumonLevelColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_CmmKomonsakiBumonInfo.BumonLevelColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property BumonLevel() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_CmmKomonsakiBumonInfo.BumonLevelColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_CmmKomonsakiBumonInfo' にある列 'BumonLevel' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_CmmKomonsakiBumonInfo.BumonLevelColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NCommonhiBumon() As Object
+            Get
+                Return Me(Me.tableM_CmmKomonsakiBumonInfo.CommonhiBumonColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_CmmKomonsakiBumonInfo.CommonhiBumonColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property CommonhiBumon() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_CmmKomonsakiBumonInfo.CommonhiBumonColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_CmmKomonsakiBumonInfo' にある列 'CommonhiBumon' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_CmmKomonsakiBumonInfo.CommonhiBumonColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NRowVersion() As Object
             Get
                 Return Me(Me.tableM_CmmKomonsakiBumonInfo.RowVersionColumn.ColumnName)
@@ -771,6 +882,42 @@ Partial Public Class CmmKomonsakiBumonInfoData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetBumonCodeNull()
             Me(Me.tableM_CmmKomonsakiBumonInfo.BumonCodeColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsBumonNameNull() As Boolean
+            Return Me.IsNull(Me.tableM_CmmKomonsakiBumonInfo.BumonNameColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetBumonNameNull()
+            Me(Me.tableM_CmmKomonsakiBumonInfo.BumonNameColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsBumonLevelNull() As Boolean
+            Return Me.IsNull(Me.tableM_CmmKomonsakiBumonInfo.BumonLevelColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetBumonLevelNull()
+            Me(Me.tableM_CmmKomonsakiBumonInfo.BumonLevelColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsCommonhiBumonNull() As Boolean
+            Return Me.IsNull(Me.tableM_CmmKomonsakiBumonInfo.CommonhiBumonColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetCommonhiBumonNull()
+            Me(Me.tableM_CmmKomonsakiBumonInfo.CommonhiBumonColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -338,6 +338,16 @@ Public Class ZaiFwConst
         ShohizeiSotozeiIriguchi = 15
         ShohizeiSotozeiDeguchi = 16
         ShohizeiZeinuki = 17
+        ' Names of the cash-book and journal screens.
+        Kanjo = 0
+        KamokuCode = 0
+        DefaultGuide = 0
+        Hojo = 1
+        HojoCode = 1
+        BumonCode = 2
+        Stacker = 13
+        ShiwakeStaker = 13
+        ImplantGuideWindow_3_1 = 13
     End Enum
 
     ''' <summary>
@@ -722,6 +732,18 @@ Public Class ZaiFwConst
         NikiHikakuShisankin = 1
         NikiHikakuShisankin2 = 2
         YosanJissekiHikaku = 5
+        ' The menu items of the journal screens under their names there.
+        GokeiZandaka2 = 0
+        JimushoCheck = 0
+        NikkichoHikakuShisan_Dogetsu = 1
+        NikkichoHikakuShisan_Kimatsu = 2
+        KamokuZandakaRengetsu = 3
+        KamokuZandakaRengetsuHyo = 3
+        KamokuZandaka_Rengetsu = 3
+        YosanhiRengetsuHyo = 4
+        Yosanhi_Rengetsu = 4
+        KcYosanJissekiHikaku = 5
+        Yosan_Jisseki_Hikaku = 5
     End Enum
 
     ''' <summary>
@@ -734,6 +756,12 @@ Public Class ZaiFwConst
         Project = 2
         All = 3
         PjAndStaff = 3
+        ' The display modes the entry screens give the department code box.
+        BumonOnly = 1
+        BumonNameAndCode = 1
+        CODE = 1
+        ProjectOnly = 2
+        BumonProject = 3
     End Enum
 
     ''' <summary>
@@ -798,6 +826,11 @@ Public Class ZaiFwConst
         日報 = 2
         Shiwake = 3
         Furikae = 3
+        ' The four category combos of the colour settings, in order.
+        Category0 = 0
+        Category1 = 1
+        Category2 = 2
+        Category3 = 3
     End Enum
 
     ''' <summary>
@@ -864,6 +897,28 @@ Public Class ZaiFwConst
         NoDisplay = 9
         なし = 9
         Orange = 2
+        ' The note colours as the journal entry (Zaimu2) stores them (FusenColorKbn "0" to "3"), the
+        ' deleted note, and "no note / no condition" under further names.
+        StandardClipNote = 0
+        GreenClipNote = 1
+        VioletClipNote = 2
+        RedClipNote = 3
+        Delete = 10
+        NoneNote = 10
+        ClipNoteColorDefault = 9
+        ColorCancel = 9
+        Initial = 9
+        KARA = 9
+        NoSelect = 9
+        NoSetting = 9
+        NoneColor = 9
+        SEARCH = 9
+        UnSet = 9
+        NoData = 9
+        Cream = 9
+        LightPink = 9
+        CreamGreen = 9
+        LightPurple = 9
     End Enum
 
     ''' <summary>
@@ -918,6 +973,11 @@ Public Class ZaiFwConst
     Public Enum KeyPress As Integer
         Plus = 0
         Minus = 1
+        ' "+" adds a compound line, "-" a single-entry line (transfer slip entry).
+        Plus_Add = 0
+        FukugoKariPlus = 0
+        Minus_Edit = 1
+        TanisuFurikae = 1
     End Enum
 
     ''' <summary>
@@ -977,14 +1037,86 @@ Public Class ZaiFwConst
         KiKbn0 = 0
         KOREIJI = 0
         Creating = 0
+        ' The slip-date tax-rate guide of the error search settings (widest date, as Kako).
+        DENPYO = 0
+        ' The month editors of the Hj totals: 翌期 (Chokugo, Jigyou) against 当期 (Tsuki).
+        Chokugo = 0
+        Jigyou = 0
         ' The current term (1): a slip up to ToJigyoNendo, the check-period month editors and the
         ' error-check output kinds paired with Toki.
         GenKi = 1
         Kitou = 1
         Kincho = 1
         AllDeta = 1
+        Tsuki = 1
         ' No term given (as Kbn_None).
         NoneKian = 10
+        ' More names of the month editors and the tax-rate date, from their callers: the next term (0)
+        ' for 翌期 radios, month counts that add 13 (or KessanTsuki) outside the current term, and the
+        ' widest tax-rate date (GetZeiritsuValidDate of imports, masters and search settings).
+        Yoki = 0
+        Yokii = 0
+        forthcomingTerm = 0
+        KessanKi = 0
+        Tsunokei = 0
+        Honnen = 0
+        Kouki = 0
+        Zen = 0
+        Menu = 0
+        Kitsuki = 0
+        Toshi = 0
+        KESSAN_1KI = 0
+        Nenji = 0
+        [Next] = 0
+        Standard = 0
+        Zeiritsu = 0
+        Zensouki = 0
+        Saishin = 0
+        IND = 0
+        KI_KBN = 0
+        SikinKeijou = 0
+        ToMonth = 0
+        JukinShiire = 0
+        Invoice = 0
+        Zaimu = 0
+        ' The current term (1): 当期 radios, month counts used as they stand, the current-term
+        ' consumption tax and the tax class guides of the master screens.
+        allTerm = 1
+        Tooki = 1
+        Tou = 1
+        ToTou = 1
+        Tougi = 1
+        Kiou = 1
+        Tokizan = 1
+        TouyonenEigyonenKobetu = 1
+        Chokutsuki = 1
+        Yobi = 1
+        Zaigen = 1
+        HonkiFw = 1
+        Jikki = 1
+        Kari = 1
+        KiKbn1 = 1
+        Tanki = 1
+        Gessho = 1
+        KaishiZandaka = 1
+        KiKbn_Getsuji = 1
+        Jigyo = 1
+        Kikan = 1
+        NowKi = 1
+        ToujitsuKi = 1
+        ToujitsuNarabini = 1
+        Zaimu2 = 1
+        Zaimusyo = 1
+        Invalid = 1
+        ShigyoKi = 1
+        KiKbnGetsuji = 1
+        ' The years before the current one (2): 前期/前々期 radios and year combos, 前年.
+        NendoKessan = 2
+        Zentoki = 2
+        Zentsuki = 2
+        ZenkinoNarabi = 2
+        KiKbn_Zenki = 2
+        Zennen = 2
     End Enum
 
     ''' <summary>
@@ -1079,6 +1211,100 @@ Public Class ZaiFwConst
         Project_Master = 54
         KyotsuhiBumon = 55
         BM = 56
+    End Enum
+
+
+    ''' <summary>No row (the month-balance input marks no previous month with it).</summary>
+    Public Const VALUE_MINUS_ONE As Integer = -1
+
+    ''' <summary>NaibuTorihikiKbn of the journal search patterns: 0 all, 1 with, 2 without internal transactions.</summary>
+    Public Const NaibuTorihikiKbnAll As String = "0"
+    Public Const NaibuTorihikiKbnNaibu As String = "1"
+    Public Const NaibuTorihikiKbnExceptNaibu As String = "2"
+
+    ''' <summary>DeleteKbn of the journal search patterns: 0 all, 1 only slips to delete, 2 only the others.</summary>
+    Public Const DeleteKbnAll As String = "0"
+    Public Const DeleteKbnKasen As String = "1"
+    Public Const DeleteKbnNasi As String = "2"
+
+    ''' <summary>The ProcessKbn of ZaiFw2AppointZandakaData (0: the plain balance read).</summary>
+    Public Enum ProcessKbn As Integer
+        ProcessKbn0 = 0
+    End Enum
+
+    ''' <summary>Tax class codes by kind: Huka (不課税) is the code 0.</summary>
+    Public Enum Kazei As Integer
+        Huka = 0
+    End Enum
+
+    ''' <summary>Settlement slips in the department allocation output (ZaiBmHaifugakuOutputCreateLogic): 1 with, 0 without.</summary>
+    Public Enum KessanShiwakeHyoji As Integer
+        Nashi = 0
+        Ari = 1
+    End Enum
+
+    ''' <summary>Amounts of the department allocation output: 1 the month's amounts (発生), 2 the running totals (累計).</summary>
+    Public Enum HasseiKarutai As Integer
+        Hassei = 1
+        Karutai = 2
+    End Enum
+
+    ''' <summary>Amount unit of the department allocation output: 0 yen, 1 thousands.</summary>
+    Public Enum KingakuTaniKbn As Integer
+        Yen = 0
+        SenYen = 1
+    End Enum
+
+
+    ''' <summary>No internal ID (the guides test for -1).</summary>
+    Public Const NAIBUID_NULL As Integer = -1
+
+    ''' <summary>
+    ''' The rows the journal search works on, by the calling screen: the single-entry rows of the journal
+    ''' entry (0), the book rows of the cash book (1), the compound rows of the transfer slip (2).
+    ''' </summary>
+    Public Enum HyojiKeishiki As Integer
+        Tannitsu = 0
+        Chobo = 1
+        Fukugo = 2
+    End Enum
+
+    ''' <summary>The month selector's mode in the journal holders: 0 months, 1 months with settlement, 2 the year.</summary>
+    Public Enum ShoriTsukiKbn As Integer
+        ShoriTsukiKbnGestuji = 0
+        ShoriTsukiKbnKessan = 1
+        ShoriTsukiKbnNenji = 2
+    End Enum
+
+    ''' <summary>
+    ''' The closing kind of the closing statements (frmZaiKsInputShiji: 0 year-end, 1 interim, 2 quarterly);
+    ''' Zensha asks the month table for the current year (GetTsukiInfo 1).
+    ''' </summary>
+    Public Enum KessanKbn As Integer
+        KessanKai = 0
+        ChukanKikan = 1
+        Rinjikai = 2
+        Zensha = 1
+    End Enum
+
+    ''' <summary>The period the journal list reads its months for (GetTsukiInfo): the current year.</summary>
+    Public Enum InputKbn As Integer
+        Nyuryoku = 1
+    End Enum
+
+
+    ''' <summary>The text an editable tax amount shows for zero.</summary>
+    Public Const Zero As String = "0"
+
+    ''' <summary>
+    ''' The error text the transfer slip passes when it only recolours its claim-kind boxes: none, so no error
+    ''' mark is set (SetSeikyuKbnBackColor marks an error for any other text).
+    ''' </summary>
+    Public Const SeikyuKbn As String = ""
+
+    ''' <summary>Active of the fintech categories and accounts (Integer): 1 in use.</summary>
+    Public Enum Active As Integer
+        Yes = 1
     End Enum
 
 End Class

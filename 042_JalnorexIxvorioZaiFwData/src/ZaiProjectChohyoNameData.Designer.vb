@@ -301,6 +301,30 @@ Partial Public Class ZaiProjectChohyoNameData
         
         Private columnChohyoNameHaifusaki As Global.System.Data.DataColumn
         
+        Private columnChohyoNameDaicho As Global.System.Data.DataColumn
+        
+        Private columnChohyoNameGenka As Global.System.Data.DataColumn
+        
+        Private columnChohyoNameSonneki As Global.System.Data.DataColumn
+        
+        Private columnKeihiName1 As Global.System.Data.DataColumn
+        
+        Private columnKeihiName2 As Global.System.Data.DataColumn
+        
+        Private columnKeihiName3 As Global.System.Data.DataColumn
+        
+        Private columnKeihiName4 As Global.System.Data.DataColumn
+        
+        Private columnKeihiName5 As Global.System.Data.DataColumn
+        
+        Private columnKeihiName6 As Global.System.Data.DataColumn
+        
+        Private columnKeihiName7 As Global.System.Data.DataColumn
+        
+        Private columnKeihiName8 As Global.System.Data.DataColumn
+        
+        Private columnGenkaName As Global.System.Data.DataColumn
+        
         Private columnRowVersion As Global.System.Data.DataColumn
         
         Private columnLastUpdateUserID As Global.System.Data.DataColumn
@@ -456,6 +480,102 @@ Partial Public Class ZaiProjectChohyoNameData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ChohyoNameDaichoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnChohyoNameDaicho
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ChohyoNameGenkaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnChohyoNameGenka
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ChohyoNameSonnekiColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnChohyoNameSonneki
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KeihiName1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKeihiName1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KeihiName2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKeihiName2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KeihiName3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKeihiName3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KeihiName4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKeihiName4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KeihiName5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKeihiName5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KeihiName6Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKeihiName6
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KeihiName7Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKeihiName7
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KeihiName8Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKeihiName8
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property GenkaNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGenkaName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property RowVersionColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnRowVersion
@@ -515,9 +635,9 @@ Partial Public Class ZaiProjectChohyoNameData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiProjectChohyoNameRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal ChohyoNameHaifugaku As Decimal, ByVal ChohyoNameKanri As String, ByVal WordNameKaishi As String, ByVal WordNameShuryo As String, ByVal ChohyoNameYosan As String, ByVal ChohyoNameKanseiKanri As String, ByVal ColumnNameUriageDaka As String, ByVal ColumnNameSeizoGenka As String, ByVal ColumnNameUriageSoRieki As String, ByVal ChohyoNameGenkaRengetsu As String, ByVal ChohyoNameZandakaTangetsu As String, ByVal ChohyoNameHaifusaki As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiProjectChohyoNameRow
+        Public Overloads Function AddM_ZaiProjectChohyoNameRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal ChohyoNameHaifugaku As String, ByVal ChohyoNameKanri As String, ByVal WordNameKaishi As String, ByVal WordNameShuryo As String, ByVal ChohyoNameYosan As String, ByVal ChohyoNameKanseiKanri As String, ByVal ColumnNameUriageDaka As String, ByVal ColumnNameSeizoGenka As String, ByVal ColumnNameUriageSoRieki As String, ByVal ChohyoNameGenkaRengetsu As String, ByVal ChohyoNameZandakaTangetsu As String, ByVal ChohyoNameHaifusaki As String, ByVal ChohyoNameDaicho As String, ByVal ChohyoNameGenka As String, ByVal ChohyoNameSonneki As String, ByVal KeihiName1 As String, ByVal KeihiName2 As String, ByVal KeihiName3 As String, ByVal KeihiName4 As String, ByVal KeihiName5 As String, ByVal KeihiName6 As String, ByVal KeihiName7 As String, ByVal KeihiName8 As String, ByVal GenkaName As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiProjectChohyoNameRow
             Dim rowM_ZaiProjectChohyoNameRow As M_ZaiProjectChohyoNameRow = CType(Me.NewRow,M_ZaiProjectChohyoNameRow)
-            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, ChohyoNameHaifugaku, ChohyoNameKanri, WordNameKaishi, WordNameShuryo, ChohyoNameYosan, ChohyoNameKanseiKanri, ColumnNameUriageDaka, ColumnNameSeizoGenka, ColumnNameUriageSoRieki, ChohyoNameGenkaRengetsu, ChohyoNameZandakaTangetsu, ChohyoNameHaifusaki, RowVersion, LastUpdateUserID, LastUpdateTime}
+            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, ChohyoNameHaifugaku, ChohyoNameKanri, WordNameKaishi, WordNameShuryo, ChohyoNameYosan, ChohyoNameKanseiKanri, ColumnNameUriageDaka, ColumnNameSeizoGenka, ColumnNameUriageSoRieki, ChohyoNameGenkaRengetsu, ChohyoNameZandakaTangetsu, ChohyoNameHaifusaki, ChohyoNameDaicho, ChohyoNameGenka, ChohyoNameSonneki, KeihiName1, KeihiName2, KeihiName3, KeihiName4, KeihiName5, KeihiName6, KeihiName7, KeihiName8, GenkaName, RowVersion, LastUpdateUserID, LastUpdateTime}
             rowM_ZaiProjectChohyoNameRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowM_ZaiProjectChohyoNameRow)
             Return rowM_ZaiProjectChohyoNameRow
@@ -554,6 +674,18 @@ Partial Public Class ZaiProjectChohyoNameData
             Me.columnChohyoNameGenkaRengetsu = MyBase.Columns("ChohyoNameGenkaRengetsu")
             Me.columnChohyoNameZandakaTangetsu = MyBase.Columns("ChohyoNameZandakaTangetsu")
             Me.columnChohyoNameHaifusaki = MyBase.Columns("ChohyoNameHaifusaki")
+            Me.columnChohyoNameDaicho = MyBase.Columns("ChohyoNameDaicho")
+            Me.columnChohyoNameGenka = MyBase.Columns("ChohyoNameGenka")
+            Me.columnChohyoNameSonneki = MyBase.Columns("ChohyoNameSonneki")
+            Me.columnKeihiName1 = MyBase.Columns("KeihiName1")
+            Me.columnKeihiName2 = MyBase.Columns("KeihiName2")
+            Me.columnKeihiName3 = MyBase.Columns("KeihiName3")
+            Me.columnKeihiName4 = MyBase.Columns("KeihiName4")
+            Me.columnKeihiName5 = MyBase.Columns("KeihiName5")
+            Me.columnKeihiName6 = MyBase.Columns("KeihiName6")
+            Me.columnKeihiName7 = MyBase.Columns("KeihiName7")
+            Me.columnKeihiName8 = MyBase.Columns("KeihiName8")
+            Me.columnGenkaName = MyBase.Columns("GenkaName")
             Me.columnRowVersion = MyBase.Columns("RowVersion")
             Me.columnLastUpdateUserID = MyBase.Columns("LastUpdateUserID")
             Me.columnLastUpdateTime = MyBase.Columns("LastUpdateTime")
@@ -566,7 +698,7 @@ Partial Public Class ZaiProjectChohyoNameData
             MyBase.Columns.Add(Me.columnJimushoID)
             Me.columnNaibuID = New Global.System.Data.DataColumn("NaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNaibuID)
-            Me.columnChohyoNameHaifugaku = New Global.System.Data.DataColumn("ChohyoNameHaifugaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnChohyoNameHaifugaku = New Global.System.Data.DataColumn("ChohyoNameHaifugaku", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnChohyoNameHaifugaku)
             Me.columnChohyoNameKanri = New Global.System.Data.DataColumn("ChohyoNameKanri", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnChohyoNameKanri)
@@ -590,6 +722,30 @@ Partial Public Class ZaiProjectChohyoNameData
             MyBase.Columns.Add(Me.columnChohyoNameZandakaTangetsu)
             Me.columnChohyoNameHaifusaki = New Global.System.Data.DataColumn("ChohyoNameHaifusaki", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnChohyoNameHaifusaki)
+            Me.columnChohyoNameDaicho = New Global.System.Data.DataColumn("ChohyoNameDaicho", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChohyoNameDaicho)
+            Me.columnChohyoNameGenka = New Global.System.Data.DataColumn("ChohyoNameGenka", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChohyoNameGenka)
+            Me.columnChohyoNameSonneki = New Global.System.Data.DataColumn("ChohyoNameSonneki", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChohyoNameSonneki)
+            Me.columnKeihiName1 = New Global.System.Data.DataColumn("KeihiName1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKeihiName1)
+            Me.columnKeihiName2 = New Global.System.Data.DataColumn("KeihiName2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKeihiName2)
+            Me.columnKeihiName3 = New Global.System.Data.DataColumn("KeihiName3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKeihiName3)
+            Me.columnKeihiName4 = New Global.System.Data.DataColumn("KeihiName4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKeihiName4)
+            Me.columnKeihiName5 = New Global.System.Data.DataColumn("KeihiName5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKeihiName5)
+            Me.columnKeihiName6 = New Global.System.Data.DataColumn("KeihiName6", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKeihiName6)
+            Me.columnKeihiName7 = New Global.System.Data.DataColumn("KeihiName7", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKeihiName7)
+            Me.columnKeihiName8 = New Global.System.Data.DataColumn("KeihiName8", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKeihiName8)
+            Me.columnGenkaName = New Global.System.Data.DataColumn("GenkaName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGenkaName)
             Me.columnRowVersion = New Global.System.Data.DataColumn("RowVersion", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRowVersion)
             Me.columnLastUpdateUserID = New Global.System.Data.DataColumn("LastUpdateUserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -795,10 +951,10 @@ Partial Public Class ZaiProjectChohyoNameData
             End Set
         End Property
         
-        Public Property ChohyoNameHaifugaku() As Decimal
+        Public Property ChohyoNameHaifugaku() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiProjectChohyoName.ChohyoNameHaifugakuColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiProjectChohyoName.ChohyoNameHaifugakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiProjectChohyoName' にある列 'ChohyoNameHaifugaku' の値は DBNull です。", e)
                 End Try
@@ -1074,6 +1230,294 @@ Partial Public Class ZaiProjectChohyoNameData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NChohyoNameDaicho() As Object
+            Get
+                Return Me(Me.tableM_ZaiProjectChohyoName.ChohyoNameDaichoColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiProjectChohyoName.ChohyoNameDaichoColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property ChohyoNameDaicho() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiProjectChohyoName.ChohyoNameDaichoColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiProjectChohyoName' にある列 'ChohyoNameDaicho' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiProjectChohyoName.ChohyoNameDaichoColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NChohyoNameGenka() As Object
+            Get
+                Return Me(Me.tableM_ZaiProjectChohyoName.ChohyoNameGenkaColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiProjectChohyoName.ChohyoNameGenkaColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property ChohyoNameGenka() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiProjectChohyoName.ChohyoNameGenkaColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiProjectChohyoName' にある列 'ChohyoNameGenka' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiProjectChohyoName.ChohyoNameGenkaColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NChohyoNameSonneki() As Object
+            Get
+                Return Me(Me.tableM_ZaiProjectChohyoName.ChohyoNameSonnekiColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiProjectChohyoName.ChohyoNameSonnekiColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property ChohyoNameSonneki() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiProjectChohyoName.ChohyoNameSonnekiColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiProjectChohyoName' にある列 'ChohyoNameSonneki' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiProjectChohyoName.ChohyoNameSonnekiColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKeihiName1() As Object
+            Get
+                Return Me(Me.tableM_ZaiProjectChohyoName.KeihiName1Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiProjectChohyoName.KeihiName1Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KeihiName1() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiProjectChohyoName.KeihiName1Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiProjectChohyoName' にある列 'KeihiName1' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiProjectChohyoName.KeihiName1Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKeihiName2() As Object
+            Get
+                Return Me(Me.tableM_ZaiProjectChohyoName.KeihiName2Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiProjectChohyoName.KeihiName2Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KeihiName2() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiProjectChohyoName.KeihiName2Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiProjectChohyoName' にある列 'KeihiName2' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiProjectChohyoName.KeihiName2Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKeihiName3() As Object
+            Get
+                Return Me(Me.tableM_ZaiProjectChohyoName.KeihiName3Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiProjectChohyoName.KeihiName3Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KeihiName3() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiProjectChohyoName.KeihiName3Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiProjectChohyoName' にある列 'KeihiName3' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiProjectChohyoName.KeihiName3Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKeihiName4() As Object
+            Get
+                Return Me(Me.tableM_ZaiProjectChohyoName.KeihiName4Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiProjectChohyoName.KeihiName4Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KeihiName4() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiProjectChohyoName.KeihiName4Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiProjectChohyoName' にある列 'KeihiName4' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiProjectChohyoName.KeihiName4Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKeihiName5() As Object
+            Get
+                Return Me(Me.tableM_ZaiProjectChohyoName.KeihiName5Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiProjectChohyoName.KeihiName5Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KeihiName5() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiProjectChohyoName.KeihiName5Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiProjectChohyoName' にある列 'KeihiName5' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiProjectChohyoName.KeihiName5Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKeihiName6() As Object
+            Get
+                Return Me(Me.tableM_ZaiProjectChohyoName.KeihiName6Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiProjectChohyoName.KeihiName6Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KeihiName6() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiProjectChohyoName.KeihiName6Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiProjectChohyoName' にある列 'KeihiName6' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiProjectChohyoName.KeihiName6Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKeihiName7() As Object
+            Get
+                Return Me(Me.tableM_ZaiProjectChohyoName.KeihiName7Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiProjectChohyoName.KeihiName7Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KeihiName7() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiProjectChohyoName.KeihiName7Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiProjectChohyoName' にある列 'KeihiName7' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiProjectChohyoName.KeihiName7Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKeihiName8() As Object
+            Get
+                Return Me(Me.tableM_ZaiProjectChohyoName.KeihiName8Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiProjectChohyoName.KeihiName8Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KeihiName8() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiProjectChohyoName.KeihiName8Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiProjectChohyoName' にある列 'KeihiName8' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiProjectChohyoName.KeihiName8Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NGenkaName() As Object
+            Get
+                Return Me(Me.tableM_ZaiProjectChohyoName.GenkaNameColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiProjectChohyoName.GenkaNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property GenkaName() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiProjectChohyoName.GenkaNameColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiProjectChohyoName' にある列 'GenkaName' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiProjectChohyoName.GenkaNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NRowVersion() As Object
             Get
                 Return Me(Me.tableM_ZaiProjectChohyoName.RowVersionColumn.ColumnName)
@@ -1310,6 +1754,150 @@ Partial Public Class ZaiProjectChohyoNameData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetChohyoNameHaifusakiNull()
             Me(Me.tableM_ZaiProjectChohyoName.ChohyoNameHaifusakiColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsChohyoNameDaichoNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiProjectChohyoName.ChohyoNameDaichoColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetChohyoNameDaichoNull()
+            Me(Me.tableM_ZaiProjectChohyoName.ChohyoNameDaichoColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsChohyoNameGenkaNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiProjectChohyoName.ChohyoNameGenkaColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetChohyoNameGenkaNull()
+            Me(Me.tableM_ZaiProjectChohyoName.ChohyoNameGenkaColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsChohyoNameSonnekiNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiProjectChohyoName.ChohyoNameSonnekiColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetChohyoNameSonnekiNull()
+            Me(Me.tableM_ZaiProjectChohyoName.ChohyoNameSonnekiColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKeihiName1Null() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiProjectChohyoName.KeihiName1Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKeihiName1Null()
+            Me(Me.tableM_ZaiProjectChohyoName.KeihiName1Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKeihiName2Null() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiProjectChohyoName.KeihiName2Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKeihiName2Null()
+            Me(Me.tableM_ZaiProjectChohyoName.KeihiName2Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKeihiName3Null() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiProjectChohyoName.KeihiName3Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKeihiName3Null()
+            Me(Me.tableM_ZaiProjectChohyoName.KeihiName3Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKeihiName4Null() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiProjectChohyoName.KeihiName4Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKeihiName4Null()
+            Me(Me.tableM_ZaiProjectChohyoName.KeihiName4Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKeihiName5Null() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiProjectChohyoName.KeihiName5Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKeihiName5Null()
+            Me(Me.tableM_ZaiProjectChohyoName.KeihiName5Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKeihiName6Null() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiProjectChohyoName.KeihiName6Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKeihiName6Null()
+            Me(Me.tableM_ZaiProjectChohyoName.KeihiName6Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKeihiName7Null() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiProjectChohyoName.KeihiName7Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKeihiName7Null()
+            Me(Me.tableM_ZaiProjectChohyoName.KeihiName7Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKeihiName8Null() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiProjectChohyoName.KeihiName8Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKeihiName8Null()
+            Me(Me.tableM_ZaiProjectChohyoName.KeihiName8Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsGenkaNameNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiProjectChohyoName.GenkaNameColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetGenkaNameNull()
+            Me(Me.tableM_ZaiProjectChohyoName.GenkaNameColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

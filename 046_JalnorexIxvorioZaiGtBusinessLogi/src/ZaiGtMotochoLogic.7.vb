@@ -53,6 +53,7 @@ Partial Public Class ZaiGtMotochoLogic
         ' account leaves the side and amount columns of the row untouched, though the header
         ' columns and the other columns are still filled.
         Dim MotoKariKamokuId As Integer = choBoKamoku
+        SetTobetsuKamoku(choBoKamoku, kariUkeNaibuID, kariBaraiNaibuID)
 
         'データ取得
         Dim cZaiTannitsu As CZaiTannitsuInfoData.C_ZaiTannitsuInfoRow = cZaiTannitsuInfo.C_ZaiTannitsuInfo(0)

@@ -1,8 +1,8 @@
 using System;
 using Jalnorex.Ixvorio.Zai.Fw.Report;
 using Jalnorex.Ixvorio.Zai.Sh.Data;
-using Framework.Data;
-using Framework.Report.Engine;
+using Jalnorex.Ixvorio.Framework.Data;
+using Jalnorex.Ixvorio.Framework.Report.Engine;
 using GrapeCity.ActiveReports;
 
 namespace Jalnorex.Ixvorio.Zai.Sh.Report

@@ -15,7 +15,7 @@ Partial Public Class frmZaiHjHibetsuShukeiOutput
     Private Sub frmZaiHjHibetsuShukeiOutput_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             '通常
-            m_group(0) = frmZaiFwPrintShijiBase.GroupCode1
+            m_group(0) = frmZaiHjHibetsuShukeiOutput.GroupCode1
             ' This group matches output type 0, the default layout.
             ' optSelectOutputType_CheckedChanged reloads the list when the type changes.
             Me.GetReportList(m_group)
@@ -333,13 +333,13 @@ Partial Public Class frmZaiHjHibetsuShukeiOutput
         '印刷種類 
         If CType(Me.optSelectOutputType0, RadioButton).Checked Then
             '通常
-            m_group(0) = frmZaiFwPrintShijiBase.GroupCode1
+            m_group(0) = frmZaiHjHibetsuShukeiOutput.GroupCode1
         ElseIf CType(Me.optSelectOutputType1, RadioButton).Checked Then
             'タイプ２
-            m_group(0) = frmZaiFwPrintShijiBase.GroupCode2
+            m_group(0) = frmZaiHjHibetsuShukeiOutput.GroupCode2
         ElseIf CType(Me.optSelectOutputType2, RadioButton).Checked Then
             'タイプ3
-            m_group(0) = frmZaiFwPrintShijiBase.GroupCode3
+            m_group(0) = frmZaiHjHibetsuShukeiOutput.GroupCode3
         Else
             ' Reached only when none of the three type buttons is checked. m_group(0) is then
             ' left unchanged.

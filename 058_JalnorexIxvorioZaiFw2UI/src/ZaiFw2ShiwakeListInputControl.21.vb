@@ -40,7 +40,7 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
         ' Cleared first so matches from an earlier trade name never carry over.
         targetKamokuCandidates.Clear()
 
-        For Each data In From item In SharedImportMapping.M_ZaiSharedImportMapping Where (CheckTargetKamokuCandidates(item, row.TradeName)) Select item.Renban
+        For Each data As Integer In From item In SharedImportMapping.M_ZaiSharedImportMapping Where (CheckTargetKamokuCandidates(item, row.TradeName)) Select item.Renban
 
             targetKamokuCandidates.Add(data)
 

@@ -100,12 +100,12 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
                     Me.isForward = False
 
                     ' Shift+Enter on ImportFlg goes to the start of the previous row. On row 0
-                    ' it either raises ImageChangeEvent(False) in the image modes or moves
+                    ' it either raises ImageChange(False) in the image modes or moves
                     ' focus to the previous control.
                     If dgdShiwakeDenpyo.ActiveCellKey = "ImportFlg" Then
                         If dgdShiwakeDenpyo.ActiveMRowIndex = 0 Then
                             If Mode = ModeType.SmartStorageMode OrElse Mode = ModeType.SmartSeikyuKanriMode OrElse Mode = ModeType.ReceiptImportMode Then
-                                RaiseEvent ImageChangeEvent(False)
+                                RaiseEvent ImageChange(False)
                                 e.Handled = True
                             Else
                                 Me.ParentForm.SelectNextControl(Me, False, True, True, True)
@@ -238,13 +238,13 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
                     End If
 
                     ' FusenButton and Verification end a row. Enter goes to the start of the
-                    ' next row. On the last row it raises ImageChangeEvent(True) in the image
+                    ' next row. On the last row it raises ImageChange(True) in the image
                     ' modes, or otherwise moves focus to the next control.
                     If dgdShiwakeDenpyo.ActiveCellKey = "FusenButton" OrElse dgdShiwakeDenpyo.ActiveCellKey = "Verification" Then
 
                         If dgdShiwakeDenpyo.ActiveMRowIndex = dgdShiwakeDenpyo.MaxMRows - 1 Then
                             If Mode = ModeType.SmartStorageMode OrElse Mode = ModeType.SmartSeikyuKanriMode OrElse Mode = ModeType.ReceiptImportMode Then
-                                RaiseEvent ImageChangeEvent(True)
+                                RaiseEvent ImageChange(True)
                                 e.Handled = True
                             Else
                                 Me.ParentForm.SelectNextControl(Me, True, True, True, True)
@@ -255,7 +255,7 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
                     ElseIf dgdShiwakeDenpyo.ActiveCellKey = "ImportFlg" AndAlso dgdShiwakeDenpyo.MRows(dgdShiwakeDenpyo.ActiveMRowIndex)("DenpyoYear").Lock Then
                         If dgdShiwakeDenpyo.ActiveMRowIndex = dgdShiwakeDenpyo.MaxMRows - 1 Then
                             If Mode = ModeType.SmartStorageMode OrElse Mode = ModeType.SmartSeikyuKanriMode OrElse Mode = ModeType.ReceiptImportMode Then
-                                RaiseEvent ImageChangeEvent(True)
+                                RaiseEvent ImageChange(True)
                                 e.Handled = True
                             Else
                                 Me.ParentForm.SelectNextControl(Me, True, True, True, True)

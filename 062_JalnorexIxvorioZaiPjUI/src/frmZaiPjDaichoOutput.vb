@@ -32,8 +32,8 @@ Partial Public Class frmZaiPjDaichoOutput
                 If opt Is optOutputKbn0 Then
                     ' Both month editors must carry the same period, since their input is checked
                     ' against that period's fiscal year.
-                    Me.uclFromOutputMonth.KiKbn = Fw.Data.ZaiFwConst.KiKbn.Tougi
-                    Me.uclToOutputMonth.KiKbn = Fw.Data.ZaiFwConst.KiKbn.Tougi
+                    Me.uclFromOutputMonth.KiKbn = Fw.Data.ZaiFwConst.KiKbn.Toki
+                    Me.uclToOutputMonth.KiKbn = Fw.Data.ZaiFwConst.KiKbn.Toki
                 Else
                     Me.uclFromOutputMonth.KiKbn = Fw.Data.ZaiFwConst.KiKbn.Yokuki
                     Me.uclToOutputMonth.KiKbn = Fw.Data.ZaiFwConst.KiKbn.Yokuki
@@ -356,7 +356,7 @@ Partial Public Class frmZaiPjDaichoOutput
         Dim ki As ZaiFwConst.KiKbn
 
         If optOutputKbn0.Checked Then
-            ki = Fw.Data.ZaiFwConst.KiKbn.Tougi
+            ki = Fw.Data.ZaiFwConst.KiKbn.Toki
         ElseIf optOutputKbn1.Checked Then
             ki = Fw.Data.ZaiFwConst.KiKbn.Yokuki
         End If

@@ -89,7 +89,7 @@ Partial Public Class frmZaiPjInput
     ''' <remarks></remarks>
     Private Sub InsertProjectInfo()
 
-        Dim dr As CPjBmInfoDs.C_ZaiProjectBumonInfoRow
+        Dim dr As CZaiProjectBumonInfoData.C_ZaiProjectBumonInfoRow
 
         dr = CPjBmInfoDs.C_ZaiProjectBumonInfo.NewC_ZaiProjectBumonInfoRow
 

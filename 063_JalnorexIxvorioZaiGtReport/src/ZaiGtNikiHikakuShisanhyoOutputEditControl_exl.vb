@@ -53,9 +53,9 @@ Public Class ZaiGtNikiHikakuShisanhyoOutputEditControl_exl
     Public Overrides Sub OutputEdit(ByVal report As EngineBase, ByVal info As OutputInfoItem)
         ' Colours come from the category palette. Header title and border both use "c1", so
         ' changing one key changes both.
-        Dim categoryColorArray As ZaiCategoryColorData() = GetCategoryColorList(GetCategoryColor())
+        Dim categoryColorArray As ZaiCategoryColorData() = GetCategoryColorList(GetCategoryColor(ZaiFwConst.Category.Gt))
         '色設定
-        ColorSetting(report, info)
+        ColorSetting(report, info, ZaiFwConst.Category.Gt)
 
         colorHederTitle = GetExColor(categoryColorArray, "c1")
         colorTitleAmikake = GetExColor(categoryColorArray, "b3")

@@ -77,7 +77,7 @@ Public Class ZaiGtShisanhyoFormMeisaiOutputEdit
             Try
 
                 '対象データ
-                zaiGtShisanhyoFormHeaderData = reportData.ShisanhyoFormHeaderDs.Item(reportData.HairetsuNumber)
+                zaiGtShisanhyoFormHeaderData = reportData.ShisanhyoFormHeaderDs(reportData.HairetsuNumber)
 
                 ' This is the same pattern as the normal path. The flag is raised before
                 ' opening so the form is closed whatever happens, and only the header is
@@ -109,10 +109,10 @@ Public Class ZaiGtShisanhyoFormMeisaiOutputEdit
             Dim zaiGtShisanhyoFormUchiMeisaiData As CZaiShisanhyoFormUchiMeisaiData
 
             '対象データ
-            zaiGtShisanhyoFormHeaderData = reportData.ShisanhyoFormHeaderDs.Item(reportData.HairetsuNumber)
+            zaiGtShisanhyoFormHeaderData = reportData.ShisanhyoFormHeaderDs(reportData.HairetsuNumber)
             ' The detail dataset is indexed with the same HairetsuNumber as the header, so
             ' both collections must line up item for item.
-            zaiGtShisanhyoFormUchiMeisaiData = reportData.ShisanhyoFormUchiMeisaiDs.Item(reportData.HairetsuNumber)
+            zaiGtShisanhyoFormUchiMeisaiData = reportData.ShisanhyoFormUchiMeisaiDs(reportData.HairetsuNumber)
 
             ' pageFlg is set after a single pass over all rows, so this loop runs once. All
             ' page breaks happen inside the For loop.

@@ -288,7 +288,7 @@ Partial Public Class frmZaiFtReceiptDataImport
         End Set
     End Property
 
-    Private _IsImageImplant As Boolean
+    Private _IsImageImplant As Boolean = True
     Public Property IsImageImplant As Boolean
         Get
             Return _IsImageImplant

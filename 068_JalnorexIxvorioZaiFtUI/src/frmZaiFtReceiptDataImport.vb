@@ -384,8 +384,6 @@ Partial Public Class frmZaiFtReceiptDataImport
 
     Private myProgress As JalnorexProgressDialog
 
-    Public Property IsThumbnailSettingWrite As Boolean = False
-    Public Property IsImageImplant As Boolean = True
     ''' <summary>
     ''' A NotifyIcon stays in the notification area until it is hidden or disposed.
     ''' </summary>

@@ -282,7 +282,7 @@ Partial Public Class frmZaiFtSharedImport
     ''' <summary>
     ''' Set through ServiceType so that the window title follows the service type.
     ''' </summary>
-    Private _serviceType As ZaiFwConst.SharedImport.ServiceType
+    Private _serviceType As ZaiFwConst.SharedImport.ServiceType = ZaiFwConst.SharedImport.ServiceType.SmartStorage
 
 #End Region
 

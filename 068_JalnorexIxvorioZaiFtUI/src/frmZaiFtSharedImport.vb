@@ -142,12 +142,6 @@ Partial Public Class frmZaiFtSharedImport
     ''' </summary>
     Private sJIS As Text.Encoding = System.Text.Encoding.GetEncoding("Shift_Jis")
 
-    ''' <summary>
-    ''' Defaults to SmartStorage when the caller sets nothing. All three service types have a title
-    ''' in DataTypeTitle; a new service type must be added there too, or it has no entry in that
-    ''' dictionary.
-    ''' </summary>
-    Public Property ServiceType As Fw.Data.ZaiFwConst.SharedImport.ServiceType = Fw.Data.ZaiFwConst.SharedImport.ServiceType.SmartStorage
 
     Private storageImageThread As System.Threading.Thread
     Private storageImageAsyncResult As IAsyncResult
@@ -165,7 +159,6 @@ Partial Public Class frmZaiFtSharedImport
     ''' </summary>
     Private reTryGetImageCount As New Dictionary(Of String, Integer)
 
-    Private Property IsKamokuCandidates As Boolean = False
 
 #End Region
 

@@ -344,7 +344,7 @@ Partial Public Class frmZaiFtSharedMappingBase
     End Sub
 
     ''' <summary>一定時間ごとに初回読み込み時のフィルタの状態を確認してフィルタ状態を更新</summary><remarks></remarks>
-    Private Sub FilterTimer_Tick()
+    Private Sub FilterTimer_Tick() Handles _FilterTimer.Tick
         'Dispose解放済みのエラースロー抑止
         Try
 

@@ -434,7 +434,7 @@ cont:
             ' before any message box is shown.
             CloseProgress()
 
-            If CheckDai6Shu(FromTsuki, KiKbn, m_KomonsakiInfo, m_tsukiInfo, cCollateKokuzeiUchiwakeShukeiInfoData) Then
+            If ZaiShzUICommon.CheckDai6Shu(FromTsuki, KiKbn, m_KomonsakiInfo, m_tsukiInfo, cCollateKokuzeiUchiwakeShukeiInfoData) Then
 
                 UIUtil.ShowMessage(UserContext, "Zai_Err_Dai6shuOutput", "", "", "", "", "", "")
                 Me.Close()

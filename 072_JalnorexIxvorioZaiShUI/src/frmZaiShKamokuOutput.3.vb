@@ -276,7 +276,7 @@ Partial Public Class frmZaiShKamokuOutput
         ' JigyoKbnAll doubles as the count of chosen-code boxes here, so changing it changes how
         ' many boxes are cleared and checked.
         For i = 1 To JigyoKbnAll
-            Me.Item(i).ClearError()
+            Me.UclKamokuCode(i).ClearError()
         Next
 
         '月範囲チェック
@@ -406,15 +406,15 @@ Partial Public Class frmZaiShKamokuOutput
         '選択科目コード
         Dim i As Integer
         For i = 1 To JigyoKbnAll
-            If String.Empty.Equals(Me.Item(i).Text) = False Then
+            If String.Empty.Equals(Me.UclKamokuCode(i).Text) = False Then
                 ' In range mode, every filled chosen-code box must also lie inside the range.
                 ' Empty boxes are skipped.
-                If Me.Item(i).Text < uclFromKamokuCode.Text OrElse _
-                        uclToKamokuCode.Text < Me.Item(i).Text Then
-                    Me.Item(i).SetError()
+                If Me.UclKamokuCode(i).Text < uclFromKamokuCode.Text OrElse _
+                        uclToKamokuCode.Text < Me.UclKamokuCode(i).Text Then
+                    Me.UclKamokuCode(i).SetError()
                     Me.CloseProgress()
                     UIUtil.ShowMessage(Me.UserContext, "Zai_Err_AppointKamokuHanni", "", "", "", "", "", "")
-                    Me.Item(i).Focus()
+                    Me.UclKamokuCode(i).Focus()
                     Return False
                 End If
             End If
@@ -440,19 +440,19 @@ Partial Public Class frmZaiShKamokuOutput
         For i = 1 To JigyoKbnAll
             ' At least one box must resolve to an account. Text that does not resolve does not
             ' count, and the error is shown on box 1.
-            If Me.Item(i).GetKamokuNaibuID.Equals(-1) = False Then
+            If Me.UclKamokuCode(i).GetKamokuNaibuID.Equals(-1) = False Then
                 existFlg = True
                 Exit For
             End If
         Next
         If existFlg = False Then
 
-            Me.Item(1).SetError()
+            Me.UclKamokuCode(1).SetError()
             Me.CloseProgress()
 
             UIUtil.ShowMessage(Me.UserContext, "Zai_Err_KamokuCode", "", "", "", "", "", "")
 
-            Me.Item(1).Focus()
+            Me.UclKamokuCode(1).Focus()
 
             Return False
 
@@ -469,19 +469,19 @@ Partial Public Class frmZaiShKamokuOutput
 
         Dim kamokuCodes As New ArrayList
         For i As Integer = 1 To JigyoKbnAll
-            If Me.Item(i).GetKamokuNaibuID.Equals(-1) = True Then
+            If Me.UclKamokuCode(i).GetKamokuNaibuID.Equals(-1) = True Then
                 Continue For
             End If
             ' Codes are matched on DBValue, and boxes with no resolved account (-1) are skipped.
             ' The first occurrence is kept and the later duplicate gets the error and focus.
-            If kamokuCodes.Contains(Me.Item(i).DBValue) = False Then
-                kamokuCodes.Add(Me.Item(i).DBValue)
+            If kamokuCodes.Contains(Me.UclKamokuCode(i).DBValue) = False Then
+                kamokuCodes.Add(Me.UclKamokuCode(i).DBValue)
                 Continue For
             End If
-            Me.Item(i).SetError()
+            Me.UclKamokuCode(i).SetError()
             Me.CloseProgress()
             UIUtil.ShowMessage(Me.UserContext, "Zai_Err_DuplicationKanjoCode", "", "", "", "", "", "")
-            Me.Item(i).Focus()
+            Me.UclKamokuCode(i).Focus()
             Return False
         Next
         Return True

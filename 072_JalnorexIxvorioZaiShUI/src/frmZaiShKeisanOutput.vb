@@ -406,7 +406,7 @@ Public Class frmZaiShKeisanOutput
             End If
             If isWarning = True Then
                 ' Answering Yes stops output; any other answer goes on.
-                If UIUtil.ShowMessage2(Me.UserContext, "Zai_con_ShTsumiageFutekiyo") = Framework.Data.MessageDialogResult2.Yes Then
+                If UIUtil.ShowMessage2(Me.UserContext, "Zai_con_ShTsumiageFutekiyo") = Framework.UI.MessageDialogResult2.Yes Then
                     Exit Sub
                 End If
             End If
@@ -468,7 +468,7 @@ Public Class frmZaiShKeisanOutput
                 For j As Integer = KuYuKakuTeiData.C_ZaiDivideJudgement.Count - 1 To 2
                     lstKeisan.Add("")
                 Next
-                If UIUtil.ShowMessage2(UserContext, "Zai_con_ShDviveCalc", "Keisankikan1", lstKeisan(0), "Keisankikan2", lstKeisan(1), "Keisankikan3", lstKeisan(2)) = Framework.Data.MessageDialogResult2.Yes Then
+                If UIUtil.ShowMessage2(UserContext, "Zai_con_ShDviveCalc", "Keisankikan1", lstKeisan(0), "Keisankikan2", lstKeisan(1), "Keisankikan3", lstKeisan(2)) = Framework.UI.MessageDialogResult2.Yes Then
                     Exit Sub
                 End If
             End If

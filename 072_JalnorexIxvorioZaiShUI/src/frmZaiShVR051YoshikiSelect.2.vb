@@ -57,7 +57,7 @@ Partial Public Class frmZaiShVR051YoshikiSelect
     Private Property ShzBaseData As DataSet
     Private Property BackupShzBaseData As DataSet
     Private Property ZenkiZenzenkiData As ZaiShZenkiZenzenkiInputResultData
-    Private Property KazeiKubun As String
+    Private Property KazeiKubun As String = "0"
     Private Property fromCalcDate As Date
     Private Property toCalcDate As Date
     Private Property OriginalSizeShinkokushoFuhyoYoshikiSelect As Size

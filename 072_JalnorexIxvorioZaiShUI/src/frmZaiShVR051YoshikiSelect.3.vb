@@ -6,34 +6,6 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI.ServiceGateway
 Partial Public Class frmZaiShVR051YoshikiSelect
     Inherits Jalnorex.Ixvorio.Zai.Fw.UI.frmZaiFwFormBase
 
-    '呼び出し元から渡されるパラメータ
-    Public Property FromCalcKikan As Integer
-    ''' <summary>
-    ''' Month numbers are matched against Tsuki in the month table. They are read only when
-    ''' ShohizeiDenpyoKekkaInfo is set.
-    ''' </summary>
-    Public Property ToCalcKikan As Integer
-    ''' <summary>
-    ''' When Nothing, ShowData skips the calc-window lookup and keeps the stored appendix style.
-    ''' </summary>
-    Public Property ShohizeiDenpyoKekkaInfo As CZaiTotalShohizeiDenpyoKekkaInfoData
-    Public ReadOnly Property ShinkokushoYoshikiKbn As String
-    Public ReadOnly Property FuhyoYoshikiKbn As String
-
-    Private Property ShzBaseData As DataSet
-
-    Private Property BackupShzBaseData As DataSet
-
-    Private Property ZenkiZenzenkiData As ZaiShZenkiZenzenkiInputResultData
-
-    Private Property KazeiKubun As String
-
-    Private ReadOnly Property ShzUserContext As Framework.Data.UserContextData
-
-    Private Property fromCalcDate As Date
-
-    Private Property toCalcDate As Date
-
     ''' <summary>データベースから情報を取得します</summary>
     Private Sub GetDBData()
         'ビジネスロジックオブジェクトを生成

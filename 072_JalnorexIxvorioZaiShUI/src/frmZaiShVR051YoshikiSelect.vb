@@ -40,23 +40,11 @@ Partial Public Class frmZaiShVR051YoshikiSelect
 
 #Region "内部変数"
 
-    ''' <summary>算出期間FROM</summary>
-    Private _FromCalcKikan As Integer = 0
-
-    ''' <summary>算出期間TO</summary>
-    Private _ToCalcKikan As Integer = 0
-
-    ''' <summary>会社の設定による早期免税取引の判断</summary>
-    Private _IsEarlyMenzei As Boolean = False
-
     ''' <summary>消費税申告書様式区分</summary>
     Private m_ShinkokushoYoshikiKbn As String = Nothing
 
     ''' <summary>消費税附表様式区分</summary>
     Private m_FuhyoYoshikiKbn As String = Nothing
-
-    ''' <summary>課税区分</summary>
-    Private _KazeiKubun As String = "0"
 
     ''' <summary>消費税用ユーザコンテキストデータ</summary>
     Private m_shzUserContext As UserContextData = Nothing

@@ -265,7 +265,7 @@ Public Class frmZaiShZeigakuOutput
             '確認メッセージ
             If existMessage Then
                 ' Only No cancels; any other answer continues the calculation.
-                If UIUtil.ShowMessage2(UserContext, "Zai_con_ShTsumiageFutekiyo", "", "", "", "", "", "") = Framework.Data.MessageDialogResult2.No Then
+                If UIUtil.ShowMessage2(UserContext, "Zai_con_ShTsumiageFutekiyo", "", "", "", "", "", "") = Framework.UI.MessageDialogResult2.No Then
                     Return
                 End If
             End If

@@ -1,5 +1,4 @@
 Imports Jalnorex.Ixvorio.Framework.Report.Engine
-Imports Framework = Jalnorex.Ixvorio.Framework
 Imports Zai = Jalnorex.Ixvorio.Zai
 Imports Jalnorex.Ixvorio.Framework.Library
 Imports Jalnorex.Ixvorio.Zai.Kb.Data

@@ -12,8 +12,6 @@ Imports Infragistics.Win.UltraWinScrollBar
 Partial Public Class frmZaiSwNikkichoInput
     Inherits frmZaiSwZaimu2InputBase
 
-    Private colorSerialNumber As Dictionary(Of Integer, Integer)
-    Friend WithEvents dgdNikkiChoList As JalnorexMultiRowSheetEx
 
     'show**********************************************************************
     ''' <summary>

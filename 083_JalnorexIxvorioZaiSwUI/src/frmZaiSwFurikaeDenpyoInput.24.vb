@@ -10,15 +10,6 @@ Imports Jalnorex.Ixvorio.Zai.Sw.Data
 
 Partial Public Class frmZaiSwFurikaeDenpyoInput
     Inherits Jalnorex.Ixvorio.Zai.Sw.UI.frmZaiSwShiwakeInputBase
-    '基準伝票等から借方・貸方に置き換えた一連番号を取得するフィルタ条件
-    Private Const FilterFurikaeKey As String = _
-            "DenpyoNumber = {0} AND DenpyoDate = '{1}' AND KessanKbn = '{2}'"
-    '検索時のソート条件(月数、決算区分、伝票日付、伝票番号、一連番号）
-    Private Const SortFurikaeDate As String = _
-            "Tsukisu ASC, KessanKbn ASC, DenpyoDate ASC, DenpyoNumber ASC, SerialNumber ASC"
-    '検索時のソート条件(月数、決算区分、伝票番号、伝票日付、一連番号）
-    Private Const SortFurikaeNumber As String = _
-            "Tsukisu ASC, KessanKbn ASC, DenpyoNumber ASC, DenpyoDate ASC, SerialNumber ASC"
     '処理中プログレスバー
     '●残高金額、摘要枠横軸位置
     '●残高金額、摘要枠幅

@@ -234,39 +234,6 @@ Partial Public Class frmZaiSwMotochoInput
             _ChoboKamokuKariKashiKbn = Value
         End Set
     End Property
-    ''' <summary>
-    ''' 科目内部ID(DB退避用)
-    ''' </summary>
-    Private Property ChoboKamokuNaibuID() As Integer
-        Get
-            Return _ChoboKamokuNaibuID
-        End Get
-        Set(ByVal Value As Integer)
-            _ChoboKamokuNaibuID = Value
-        End Set
-    End Property
-    ''' <summary>
-    ''' 補助内部ID(DB退避用)
-    ''' </summary>
-    Private Property ChoboHojoNaibuID() As Integer
-        Get
-            Return _ChoboHojoNaibuID
-        End Get
-        Set(ByVal Value As Integer)
-            _ChoboHojoNaibuID = Value
-        End Set
-    End Property
-    ''' <summary>
-    ''' 部門内部ID(DB退避用)
-    ''' </summary>
-    Private Property ChoboBumonNaibuID() As Integer
-        Get
-            Return _ChoboBumonNaibuID
-        End Get
-        Set(ByVal Value As Integer)
-            _ChoboBumonNaibuID = Value
-        End Set
-    End Property
 
 #End Region
 

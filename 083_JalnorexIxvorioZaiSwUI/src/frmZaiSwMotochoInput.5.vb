@@ -366,7 +366,7 @@ Partial Public Class frmZaiSwMotochoInput
     ''' 仕訳スタッカー複写のイベント処理
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub frmZaiSwMotochoInput_ShiwakeStackerDuplicateEvent()
+    Private Sub frmZaiSwMotochoInput_ShiwakeStackerDuplicateEvent() Handles Me.ShiwakeStackerDuplicateEvent
         Try
             ' While JishoInyoKbn is set, the copy does nothing.
             If JishoInyoKbn Then

@@ -14,58 +14,6 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI.ServiceGateway
 Partial Public Class frmZaiSwNikkichoInput
     Inherits frmZaiSwZaimu2InputBase
 
-    Friend WithEvents btnBack As Framework.UI.JalnorexButton
-    Friend WithEvents ZaiFw2ShoriSettei1 As Zai.Fw2.UI.ZaiFw2ShoriSettei
-    Friend WithEvents lblDenpyoGokei As Framework.UI.JalnorexLabel
-    Friend WithEvents uclDenpyoGokei As Fw.UI.ZaiFwEqualLayoutWithColon
-    Friend WithEvents lblKariKei As Framework.UI.JalnorexLabel
-    Friend WithEvents uclKariKei As Fw.UI.ZaiFwEqualLayoutWithColon
-    Friend WithEvents uclKashiKei As Fw.UI.ZaiFwEqualLayoutWithColon
-    Friend WithEvents lblKashiKei As Framework.UI.JalnorexLabel
-    Friend WithEvents lblGokei As Framework.UI.JalnorexLabel
-    Friend WithEvents uclGokei As Fw.UI.ZaiFwEqualLayoutWithColon
-    Friend WithEvents lblDenpyoMonthFrom As Framework.UI.JalnorexLabel
-    Friend WithEvents uclDenpyoDate As Fw.UI.ZaiFwEqualLayoutWithColon
-    Friend WithEvents lblMonthFrom As Framework.UI.JalnorexLabel
-    Friend WithEvents lblDenpyoMonthTo As Framework.UI.JalnorexLabel
-    Friend WithEvents lblMonthTo As Framework.UI.JalnorexLabel
-    Friend WithEvents lblMonthFromTo As Framework.UI.JalnorexLabel
-    Friend WithEvents lblDisdlayKamoku As Framework.UI.JalnorexLabel
-    Friend WithEvents lblDisdlayKamokuCode As Framework.UI.JalnorexLabel
-    Friend WithEvents lblDisdlayKamokuCodeColon As Framework.UI.JalnorexLabel
-    Friend WithEvents lblHyojiName As Framework.UI.JalnorexLabel
-    Friend WithEvents uclDisplayMaisu As Fw.UI.ZaiFwEqualLayoutWithColon
-    Friend WithEvents lblDisplayMaisu As Framework.UI.JalnorexLabel
-    Friend WithEvents lblMai As Framework.UI.JalnorexLabel
-    Friend WithEvents linDenpyoGokei As Framework.UI.JalnorexLine
-    Friend WithEvents linGokei As Framework.UI.JalnorexLine
-    Friend WithEvents linKashiKei As Framework.UI.JalnorexLine
-    Friend WithEvents linKariKei As Framework.UI.JalnorexLine
-    Friend WithEvents pnlFilter As Fw.UI.ZaiFwShiwakeFilterPanel
-    Friend WithEvents uclFilter01 As Fw.UI.ZaiFwShiwakeFilterControl
-    Friend WithEvents uclFilter02 As Fw.UI.ZaiFwShiwakeFilterControl
-    Friend WithEvents uclFilter03 As Fw.UI.ZaiFwShiwakeFilterControl
-    Friend WithEvents lblFilterKari As Framework.UI.JalnorexLabel
-    Friend WithEvents uclFilter04 As Fw.UI.ZaiFwShiwakeFilterControl
-    Friend WithEvents uclFilter05 As Fw.UI.ZaiFwShiwakeFilterControl
-    Friend WithEvents uclFilter06 As Fw.UI.ZaiFwShiwakeFilterControl
-    Friend WithEvents uclFilter07 As Fw.UI.ZaiFwShiwakeFilterControl
-    Friend WithEvents uclFilter08 As Fw.UI.ZaiFwShiwakeFilterControl
-    Friend WithEvents uclFilter09 As Fw.UI.ZaiFwShiwakeFilterControl
-    Friend WithEvents lblFilterKashi As Framework.UI.JalnorexLabel
-    Friend WithEvents uclFilter16 As Fw.UI.ZaiFwShiwakeFilterControl
-    Friend WithEvents uclFilter17 As Fw.UI.ZaiFwShiwakeFilterControl
-    Friend WithEvents uclFilter10 As Fw.UI.ZaiFwShiwakeFilterControl
-    Friend WithEvents uclFilter11 As Fw.UI.ZaiFwShiwakeFilterControl
-    Friend WithEvents uclFilter12 As Fw.UI.ZaiFwShiwakeFilterControl
-    Friend WithEvents uclFilter13 As Fw.UI.ZaiFwShiwakeFilterControl
-    Friend WithEvents uclFilter14 As Fw.UI.ZaiFwShiwakeFilterControl
-    Friend WithEvents uclFilter15 As Fw.UI.ZaiFwShiwakeFilterControl
-    Friend WithEvents uclFilter18 As Fw.UI.ZaiFwShiwakeFilterControl
-    Friend WithEvents uclFilter19 As Fw.UI.ZaiFwShiwakeFilterControl
-    Friend WithEvents uclFilter20 As Fw.UI.ZaiFwShiwakeFilterControl
-    Friend WithEvents btnFilterClear As Framework.UI.JalnorexButton
-    Friend WithEvents btnFilter As Framework.UI.JalnorexButton
 
     Private ReadOnly Property MyDataHolder() As ZaiSwNikkichoInputHolder
         Get
@@ -149,7 +97,6 @@ Partial Public Class frmZaiSwNikkichoInput
             pnlFilter.Data = m_ShiwakeSearchKekkaInfoData
         End Set
     End Property
-    Private m_ShiwakeSearchKekkaInfoData As CZaiShiwakeSearchKekkaInfoData
 
     ''' <summary>
     ''' 表示されている仕訳伝票を取得します

@@ -12,37 +12,6 @@ Partial Public Class frmZaiSwNikkichoInput
     Inherits frmZaiSwZaimu2InputBase
 
 #Region "Members"
-    ''' <summary>
-    ''' 初期表示された期でで起動されたかを保持するフラグ
-    ''' </summary>
-    Private isCloseAt As Boolean
-
-    ''' <summary>
-    ''' 軽減税率対応追加項目　税率(減)マスタ
-    ''' </summary>
-    Private m_KeigenZeiritsuData As List(Of ZaiZeiritsuData.M_ZaiZeiritsuRow)
-
-    ''' <summary>
-    ''' 更新されたタコシート領域の序数
-    ''' </summary>
-    Private modifiedSerialNumber As List(Of Int32)
-
-    ''' <summary>
-    ''' 項目名(SF10)ヘルプ判定処理用
-    ''' </summary>
-    Private isItemHelpMode As Boolean
-
-    ''' <summary>
-    ''' 出力形式アイテムマスタ一覧データ
-    ''' </summary>
-    Private m_outputStyleData As ZaiOutputStyleData
-
-    ''' <summary>
-    ''' 仕訳一覧のデータソース
-    ''' </summary>
-    Private m_shiwakeDataView As DataView
-
-    Private backupDataHolder As ZaiSwNikkichoInputHolder
 
 #End Region
 

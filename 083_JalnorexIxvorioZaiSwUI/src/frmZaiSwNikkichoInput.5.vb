@@ -17,11 +17,6 @@ Partial Public Class frmZaiSwNikkichoInput
 
 #Region "フィールド"
 
-    Private haveVer31License As Boolean
-
-
-    ''' <summary>新規行をオリジナルの後に追加する場合はTrue</summary>
-    Private isInsertPositionAfter As Boolean
 
 #End Region
 

@@ -15,14 +15,6 @@ Imports Jalnorex.Ixvorio.Zai.Ms.UI
 Partial Public Class frmZaiSwNikkichoInput
     Inherits frmZaiSwZaimu2InputBase
 
-    '記録色フィルター変数
-    Private Const SetColorFilter1 As String = "(KariInputKbn='{0}' OR KariZeiritsuKbn='{1}' OR (KariKazeiKbn>={2} AND KariKazeiKbn<={3}) OR KariSeikyuKbn='{4}')"
-    ''' <summary>
-    ''' Same placeholders and order as SetColorFilter1, applied to the credit columns. {0}, {1}
-    ''' and {4} are compared as quoted strings; {2} and {3} form an inclusive numeric range,
-    ''' e.g. 10 and 19 match KashiKazeiKbn 10 through 19.
-    ''' </summary>
-    Private Const SetColorFilter2 As String = "(KashiInputKbn='{0}' OR KashiZeiritsuKbn='{1}' OR (KashiKazeiKbn>={2} AND KashiKazeiKbn<={3}) OR KashiSeikyuKbn='{4}')"
 
     ''段数が変更されたシリアル番号群
     ''色変更されたシリアル番号群

@@ -76,8 +76,6 @@ Partial Public Class frmZaiSwRenzokuSearchShiji
 
     Private extensionTable As ZaiShiwakeDenpyoExtensionData.M_ZaiShiwakeDenpyoExtensionDataTable '汎用データ
 
-    'ソート
-    Public Property SortKey As String = ""
     ''' <summary>
     ''' Nothing until assigned, so check it before lookups.
     ''' </summary>

@@ -8,47 +8,6 @@ Partial Public Class frmZaiSwShiwakeInputBase
 
 #Region "プロパティ"
 
-    ''' <summary>
-    ''' 現在の入力エリアのモード
-    ''' </summary>
-    Protected Property CurrentInputAreaMode As InputAreaMode
-
-    ''' <summary>
-    ''' 現在の伝票索引
-    ''' </summary>
-    Protected Property CurrentDenpyoIndex As Integer
-
-    ' [Ctrlキー] ショートカット表示のためのtimerに使用
-
-    ' [Ctrlキー] ショートカットを表示するラベルリスト
-
-    ' [Ctrlキー] ショートカットラベル表示中か
-
-    ''' <summary>
-    ''' 辞書引用モードか保持
-    ''' </summary>
-    Protected Property JishoInyoKbn As Boolean
-
-    ''' <summary>
-    ''' 連続検索用の番号リスト
-    ''' </summary>
-    Public Property RenzokuSearchNumberList() As Integer()
-
-
-    ''' <summary>
-    ''' 常に最後に開いたインプラントの保持用
-    ''' </summary>
-    Protected Property StackerBeforeImplantGuide As ZaiFwImplantGuideBase
-
-    ''' <summary>
-    ''' 常に最後に開いたインプラントの入力中のセル座標保持用(indexを使用)
-    ''' </summary>
-    Protected Property StackerBeforeIndex As Integer
-
-    ''' <summary>
-    ''' 常に最後に開いたセル引用の入力中のコントロール名保持用
-    ''' </summary>
-    Protected Property StackerBeforeControl As String
 
 #Region "摘要"
 
@@ -454,7 +413,7 @@ Partial Public Class frmZaiSwShiwakeInputBase
     Friend Sub SetShortCutLabel(ByVal controls() As Windows.Forms.Control)
         Dim i As Integer = 1
         For Each ctrl As Windows.Forms.Control In controls
-            Dim label As ZaiFwRoundedLabel = New ZaiFwRoundedLabel
+            Dim label As Evrilix.Fw.UI.EvrilixFwRoundedLabel = New Evrilix.Fw.UI.EvrilixFwRoundedLabel
             label.Text = If(i = 10, "0", i.ToString)
             label.BackColor = Color.Crimson
             ' The label uses the target's Location, offset by 3 pixels, but is added to

@@ -49,9 +49,6 @@ Partial Public Class frmZaiSwShiwakeInputBase
 #End Region
 
 #Region "変数定義"
-    Private Property IsCurrentInputReceiptMeisai As Boolean = False
-    Friend Property IsUpdateInputSettei As Boolean = False
-    Friend Property IsUpdateZeigakuShiwakeAutoKbn As Boolean = False
     Protected KazeiKbnKamotsuList As New List(Of Integer) From {45, 55, 65}
     ''' <summary>
     ''' Input starts as Disabled until the screen switches it to another mode.
@@ -78,12 +75,10 @@ Partial Public Class frmZaiSwShiwakeInputBase
     Public TsukisuCalcGW As New ZaiFwTsukisuCalcLogicGW
 
     Private ctrlKeyDownTime As DateTime = DateTime.MinValue
-    Private Property infoShowTimer As New Timer
-    Private shortCutLabels As New List(Of ZaiFwRoundedLabel)
+    Private shortCutLabels As New List(Of Evrilix.Fw.UI.EvrilixFwRoundedLabel)
     Private isShortCutLabelShow As Boolean = False
     Private nowImageSerialNumber As Integer = 0
 
-    Public Property RenzokuSearchPatternName As String = String.Empty
 #End Region
 
 #Region "プロパティ(Private)"

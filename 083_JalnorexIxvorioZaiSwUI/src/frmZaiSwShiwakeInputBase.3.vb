@@ -46,7 +46,7 @@ Partial Public Class frmZaiSwShiwakeInputBase
        ''' <summary>
        ''' 都度インフォメーション用タイマー
        ''' </summary>
-       Private WithEvents infoShowTimer As Timer
+       Private WithEvents infoShowTimer As New Timer
 #End Region
 
 #Region "プロパティ"
@@ -893,7 +893,7 @@ Partial Public Class frmZaiSwShiwakeInputBase
        ''' </summary>
        ''' <value>連続検索パターン名</value>
        ''' <returns>連続検索パターン名</returns>
-       Public Property RenzokuSearchPatternName() As String
+       Public Property RenzokuSearchPatternName() As String = String.Empty
 
        ''' <summary>
        ''' 連続検索ラベル設定フラグ

@@ -44,7 +44,7 @@ Partial Public Class frmZaiSwVerify
             txtPreDenpyoDateMonth.Value = Month(preRow.DenpyoDate)
         End If
 
-        txtPreDenpyoDateDay.Value = Day(preRow.DenpyoDate)
+        txtPreDenpyoDateDay.Value = DateAndTime.Day(preRow.DenpyoDate)
 
         ' 借方科目
         uclPreKariKamokuCode.SetNaibuIDDBValue(preRow.KariKamokuNaibuID)

@@ -185,7 +185,7 @@ SkipInputDetaiComponents:
             ' Each opposite-side field below is compared with this result. If the field is empty
             ' or equal to it, it counts as still on its default and is replaced with the value
             ' from outData. Any other value is kept.
-            outDataOther = CallShohizeiKbnDefault(If(itemMode = KariKashiKbn.Karikata, ShohizeiKbnDefaultMode.Karikata, ShohizeiKbnDefaultMode.Kashikata))
+            outDataOther = CallShohizeiKbnDefault(If(itemMode = KariKashiKbn.Karikata, ShohizeiKbnDefaultMode.KarikataOnly, ShohizeiKbnDefaultMode.KashikataOnly))
 
             'インプットデフォルト取得
             Dim defaultInputOther As String = GetDefaulteData(itemMode, ShohizeiKbnDefaultDataType.Input, outDataOther)
@@ -403,7 +403,7 @@ SkipInputDetaiComponents:
     ''' </summary>
     ''' <param name="targetDate">対象日付</param>
     ''' <remarks></remarks>
-    Private Sub SetEnabledKomoku(ByVal targetDate As Date?)
+    Private Sub SetEnabledKomoku(Optional ByVal targetDate As Date? = Nothing)
         ' Every step below reads M_ZaiBasicInfo(0), so nothing is set without it.
         If Me.basicInfoData Is Nothing Then
             Return

@@ -1,6 +1,7 @@
 Option Strict Off
 Option Explicit On
 
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmZaiSwVerify
     Inherits Jalnorex.Ixvorio.Zai.Fw.UI.frmZaiFwFormBase
 

@@ -129,7 +129,7 @@ Partial Public Class frmZaiSwVerify : Inherits Jalnorex.Ixvorio.Zai.Fw.UI.frmZai
     ''' </summary>
     ''' <value>生産管理請求区分コード</value>
     ''' <returns>請求区分データ</returns>
-    Private ReadOnly Property GetSeikyuKbnData(ByVal seikyuKbn As String) As ZaiFwSeikyuKbnData
+    Default Friend ReadOnly Property GetSeikyuKbnData(ByVal seikyuKbn As String) As ZaiFwSeikyuKbnData
         Get
             '請求区分データの更新
             If Me._SeikyuKbnData Is Nothing Then

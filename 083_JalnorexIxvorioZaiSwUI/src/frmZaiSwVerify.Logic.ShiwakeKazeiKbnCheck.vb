@@ -157,7 +157,7 @@ Partial Public Class frmZaiSwVerify
     ''' <summary>
     ''' 各入力に対する伝票日付を返す
     ''' </summary>
-    Private Function GetDenpyoDate(ByVal isPre As Boolean) As DateTime
+    Private Function GetDenpyoDate(Optional ByVal isPre As Boolean = False) As DateTime
         ' Month and day fall back to the previous entry on their own. A zero month alone takes
         ' the previous month and keeps the typed day.
         Dim month As Integer = If((isPre OrElse (txtDenpyoDateMonth.CalculateValue = 0 AndAlso Not Me.Mode)), CType(txtPreDenpyoDateMonth.CalculateValue, Integer), CType(txtDenpyoDateMonth.CalculateValue, Integer))

@@ -25,15 +25,11 @@ Partial Public Class frmZaiSwZaimu2Input
 #End Region
 
 #Region "プロパティ"
-    '''<summary>期選択コントロール</summary>
-    Protected Friend Overrides Property GetsujiSelector1 As ZaiFwGetsujiSelector
 
 #End Region
 
 #Region "ShiwakeInputBaseクラスで実装している抽象プロパティ"
 
-    '''<summary>仕訳データビュー</summary>
-    Protected Overrides Property ShiwakeDataView As DataView
 
 #End Region
 

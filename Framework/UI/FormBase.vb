@@ -221,7 +221,16 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             MyBase.OnKeyUp(e)
         End Sub
 
+        ''' <summary>閉じるときの確認をせずに閉じるか(派生画面が閉じる処理で参照します)</summary>
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public Property IsSilentClose As Boolean
+
+        ''' <summary>画面が閉じられたか</summary>
+        <Browsable(False)>
+        Public ReadOnly Property IsClosed As Boolean
+
         Protected Overrides Sub OnFormClosed(e As FormClosedEventArgs)
+            _IsClosed = True
             MyBase.OnFormClosed(e)
             FormController.Instance.NotifyClosed(Me)
         End Sub

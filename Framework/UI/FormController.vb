@@ -156,7 +156,11 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                 child.StartPosition = FormStartPosition.Manual
                 child.Location = parent.Location
             End If
-            child.Show()
+            Try
+                child.Show()
+            Catch ex As ObjectDisposedException When child.IsDisposed
+                ' 画面が Load で自分を閉じた(開けない)場合。Mono の Show はここで例外になります
+            End Try
             If child.IsDisposed Then Return child
             child.FormOpend()
             Return child

@@ -76,8 +76,25 @@ Namespace Jalnorex.Ixvorio.Framework.UI
     ''' </summary>
     Public NotInheritable Class SizeChangeController
 
+        ''' <summary>拡大区分(FormExpansion の expansionType と同じ値)</summary>
+        Public Enum ExpansionType
+            Normal = 0
+            MediumExpantion = 1
+            LargeExpantion = 2
+        End Enum
+
         Private Sub New()
         End Sub
+
+        ''' <summary>設計時の大きさの画面を、画面の作業領域に収まる範囲でどこまで拡大できるか</summary>
+        Public Shared Function GetExpansionLimits(ByVal designWidth As Integer, ByVal designHeight As Integer) As ExpansionType
+            Dim area As Rectangle = Screen.PrimaryScreen.WorkingArea
+            For Each t As ExpansionType In {ExpansionType.LargeExpantion, ExpansionType.MediumExpantion}
+                Dim factor As Single = 1.0F + CInt(t) / 8.0F
+                If designWidth * factor <= area.Width AndAlso designHeight * factor <= area.Height Then Return t
+            Next
+            Return ExpansionType.Normal
+        End Function
 
         ''' <summary>設定された拡大区分(設定がなければ 0)</summary>
         Public Shared Function LoadFontSize() As Integer

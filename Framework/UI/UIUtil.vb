@@ -21,6 +21,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
     Public Enum OutputSize
         Normal = 0
         Big = 1
+        Small = 2
+        S = Small
     End Enum
 
     ''' <summary>メッセージ表示時に初期フォーカスを置くボタン</summary>
@@ -29,6 +31,9 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Yes = 1
         No = 2
         Cancel = 3
+        ''' <summary>どのボタンにも初期フォーカスを置かない</summary>
+        NoneFocus = 4
+        Close = 5
     End Enum
 
     ''' <summary>
@@ -97,6 +102,49 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Dim icon As MessageBoxIcon
             GetKind(messageID, buttons, icon)
             Return MessageBox.Show(BuildMessageText(messageID, args), Caption, buttons, icon)
+        End Function
+
+        ''' <summary>
+        ''' メッセージID のメッセージを、「今後このメッセージを表示しない」のチェックボックス付きで表示します。
+        ''' 押されたボタンとチェックの状態を返します。
+        ''' </summary>
+        ''' <param name="parameters">置換キーと値の組(なければ Nothing)</param>
+        ''' <param name="showCheckBox">チェックボックスを出すか</param>
+        Public Shared Function ShowMessage(ByVal userContext As UserContextData, ByVal messageID As String, ByVal parameters As Object(), ByVal showCheckBox As Boolean) As MessageInfoResultData
+            Dim buttons As MessageBoxButtons
+            Dim icon As MessageBoxIcon
+            GetKind(messageID, buttons, icon)
+            Dim result As New MessageInfoResultData()
+            Using f As New Form()
+                f.Text = Caption
+                f.FormBorderStyle = FormBorderStyle.FixedDialog
+                f.StartPosition = FormStartPosition.CenterParent
+                f.MinimizeBox = False : f.MaximizeBox = False
+                Dim lbl As New Label() With {.Text = BuildMessageText(messageID, If(parameters, New Object() {})), .AutoSize = False}
+                lbl.SetBounds(12, 12, 420, 80)
+                f.Controls.Add(lbl)
+                Dim chk As New CheckBox() With {.Text = "今後このメッセージを表示しない", .AutoSize = True, .Visible = showCheckBox}
+                chk.Location = New Point(12, 96)
+                f.Controls.Add(chk)
+                Dim results As DialogResult()
+                Select Case buttons
+                    Case MessageBoxButtons.YesNo : results = {DialogResult.Yes, DialogResult.No}
+                    Case MessageBoxButtons.YesNoCancel : results = {DialogResult.Yes, DialogResult.No, DialogResult.Cancel}
+                    Case MessageBoxButtons.OKCancel : results = {DialogResult.OK, DialogResult.Cancel}
+                    Case Else : results = {DialogResult.OK}
+                End Select
+                Dim x As Integer = 12
+                For Each r As DialogResult In results
+                    Dim btn As New Button() With {.Text = r.ToString(), .DialogResult = r}
+                    btn.SetBounds(x, 124, 90, 28)
+                    f.Controls.Add(btn)
+                    x += 96
+                Next
+                f.ClientSize = New Size(444, 164)
+                result.DialogResult = f.ShowDialog()
+                result.IsCheckBox = showCheckBox AndAlso chk.Checked
+            End Using
+            Return result
         End Function
 
         ''' <summary>メッセージID のメッセージを大きな表示で出します</summary>
@@ -189,6 +237,45 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                                                    Optional ByVal icon As MessageBoxIcon = MessageBoxIcon.Warning) As MessageDialogResult2
             Return ToResult2(MessageBox.Show(If(message, ""), Caption, buttons, icon))
         End Function
+
+        ''' <summary>
+        ''' 文字を指定したボタン(空文字のボタンは出しません)を並べたメッセージを表示します。
+        ''' 1 番目のボタンは FastDialogResult1、n 番目は FastDialogResult1 + (n - 1) * 1000 を返し、
+        ''' ボタンを押さずに閉じたときは defaultResult を返します。
+        ''' </summary>
+        Public Shared Function ShowCustomButtonMessage2(ByVal userContext As UserContextData, ByVal caption As String, ByVal message As String,
+                                                        ByVal icon As MessageBoxIcon, ByVal writeLog As Boolean, ByVal size As OutputSize,
+                                                        ByVal button1 As String, ByVal button2 As String, ByVal button3 As String, ByVal button4 As String,
+                                                        ByVal button5 As String, ByVal button6 As String, ByVal button7 As String, ByVal button8 As String,
+                                                        ByVal button9 As String, ByVal button10 As String, ByVal button11 As String, ByVal button12 As String,
+                                                        ByVal defaultResult As MessageDialogResult2, ByVal initFocus As MessageButtonInitFocus,
+                                                        ByVal topMost As Boolean) As MessageDialogResult2
+            Dim texts As String() = {button1, button2, button3, button4, button5, button6, button7, button8, button9, button10, button11, button12}
+            Dim choices As New List(Of KeyValuePair(Of MessageDialogResult2, String))()
+            For i As Integer = 0 To texts.Length - 1
+                If Not String.IsNullOrEmpty(texts(i)) Then
+                    choices.Add(New KeyValuePair(Of MessageDialogResult2, String)(CType(MessageDialogResult2.FastDialogResult1 + i * 1000, MessageDialogResult2), texts(i)))
+                End If
+            Next
+            Dim r As MessageDialogResult2 = ChoiceDialog.Show(If(message, ""), icon, choices)
+            If Not choices.Any(Function(c) c.Key = r) Then Return defaultResult
+            Return r
+        End Function
+
+        ''' <summary>複数行シートのセル(レコード・列・行)の値</summary>
+        Public Shared Function GetSheetValue(ByVal sheet As GrapeCity.Win.ElTabelle.MultiRowSheet, ByVal mRow As Integer, ByVal column As Integer, ByVal row As Integer) As Object
+            Return sheet(mRow, column, row).Value
+        End Function
+
+        ''' <summary>セルの値</summary>
+        Public Shared Function GetCellValue(ByVal cell As GrapeCity.Win.ElTabelle.Cell) As Object
+            Return If(cell Is Nothing, Nothing, cell.Value)
+        End Function
+
+        ''' <summary>選択入力欄に値を選ばせます(値が Nothing/DBNull なら defaultValue)</summary>
+        Public Shared Sub SetValue(ByVal combo As JalnorexComboEditor, ByVal value As Object, ByVal defaultValue As Object)
+            combo.Value = If(value Is Nothing OrElse IsDBNull(value), defaultValue, value)
+        End Sub
 
         Private Shared Function ToResult2(ByVal r As DialogResult) As MessageDialogResult2
             Select Case r

@@ -75,6 +75,14 @@ Namespace GrapeCity.ActiveReports
         ''' <summary>The page being built (1 based) while the report runs.</summary>
         Public Property PageNumber As Integer
 
+        ''' <summary>The page last made (Nothing while the report has made no page).</summary>
+        Public ReadOnly Property CurrentPage As Global.GrapeCity.ActiveReports.Document.Section.Page
+            Get
+                If Document.Pages.Count = 0 Then Return Nothing
+                Return Document.Pages(Document.Pages.Count - 1)
+            End Get
+        End Property
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 

@@ -215,13 +215,45 @@ namespace SqlServerStandIn
                         w.Done(done, more | TokenWriter.DoneCount, 0, changes);
                         return;
                     }
-                case "IF": case "WHILE": case "EXEC": case "EXECUTE": case "RETURN":
+                case "EXEC": case "EXECUTE":
+                    if (st.Count > 1 && HasProcedure(st[1].T)) { Exec(st, w, done, more); return; }
+                    if (st.Count > 1 && st[1].IsName) throw new TsqlException(2812, "Could not find stored procedure '" + st[1].T + "'.");
+                    throw Unsupported(first);
+                case "IF": case "WHILE": case "RETURN":
                     throw Unsupported(first);
                 default:
                     Query(st, w, done, more, 0);
                     return;
             }
             w.Done(done, more, 0, 0);
+        }
+
+        /// <summary>EXEC[UTE] proc [@p =] value, ...: runs a procedure of tsql_routines with the arguments' values, then the batch goes on.</summary>
+        void Exec(List<Tok> st, TokenWriter w, int done, int more)
+        {
+            var args = new List<KeyValuePair<string, object>>();
+            if (st.Count > 2)
+                foreach (var a in SqlRewrite.SplitCommas(st, 2, st.Count))
+                {
+                    var arg = a.Where(x => !x.IsAny("OUTPUT", "OUT")).ToList();
+                    bool named = arg.Count > 2 && arg[0].K == K.Param && arg[1].IsOp("=");
+                    args.Add(new KeyValuePair<string, object>(named ? arg[0].T : null, Eval(named ? arg.Skip(2) : arg)));
+                }
+            var outerVars = vars;
+            var outerTypes = new Dictionary<string, string>(varTypes, StringComparer.OrdinalIgnoreCase);
+            var outerTables = tableVars.ToList();
+            tableVars.Clear();
+            bool ok;
+            try { ok = RunProcedure(st[1].T, args, w); }
+            finally
+            {
+                vars = outerVars;
+                varTypes.Clear();
+                foreach (var kv in outerTypes) varTypes[kv.Key] = kv.Value;
+                tableVars.Clear();
+                foreach (var t in outerTables) tableVars.Add(t);
+            }
+            w.Done(done, more | (ok ? 0 : TokenWriter.DoneError), 0, 0);
         }
 
         static TsqlException Unsupported(string what) => new TsqlException(102, what + " is not supported by the SQL Server stand-in.");

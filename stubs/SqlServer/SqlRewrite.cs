@@ -58,6 +58,7 @@ namespace SqlServerStandIn
             "UNIQUE", "CONSTRAINT", "CREATE", "TABLE", "INDEX", "VIEW", "DROP", "TEMP", "IF", "EXCEPT", "INTERSECT", "ROWS", "RANGE",
         };
         static readonly HashSet<string> CharTypes = new HashSet<string>(StringComparer.OrdinalIgnoreCase) { "char", "varchar", "nchar", "nvarchar", "text", "ntext", "sysname" };
+        static readonly HashSet<string> IntTypes = new HashSet<string>(StringComparer.OrdinalIgnoreCase) { "int", "bigint", "smallint", "tinyint" };
 
         // ---------------------------------------------------------------- tokens and statements
 
@@ -497,9 +498,17 @@ namespace SqlServerStandIn
                         }
                         if (at > 0)
                         {
-                            var repl = new List<Tok> { W("tsql_convert"), LP, new Tok(K.Str, string.Concat(t.Skip(at + 1).Take(m - at - 1).Select(z => z.T))), Comma };
+                            // A character or integer CAST also gets SQLite's affinity of that type (CAST(... AS TEXT/INTEGER)), so that,
+                            // as in T-SQL, CAST('1' AS nvarchar(2)) = 1 and CAST(x AS int) = '1' compare as the same value.
+                            string type = string.Concat(t.Skip(at + 1).Take(m - at - 1).Select(z => z.T));
+                            string baseType = type.Split('(')[0].Trim();
+                            string affinity = CharTypes.Contains(baseType) ? "TEXT" : IntTypes.Contains(baseType) ? "INTEGER" : null;
+                            var repl = new List<Tok>();
+                            if (affinity != null) { repl.Add(W("CAST")); repl.Add(LP); }
+                            repl.AddRange(new[] { W("tsql_convert"), LP, new Tok(K.Str, type), Comma });
                             repl.AddRange(t.Skip(i + 2).Take(at - i - 2));
                             repl.Add(RP);
+                            if (affinity != null) { repl.Add(W("AS")); repl.Add(W(affinity)); repl.Add(RP); }
                             t.RemoveRange(i, m - i + 1);
                             t.InsertRange(i, repl);
                             o.Add(t[i]);

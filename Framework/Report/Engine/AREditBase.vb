@@ -130,7 +130,7 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
         ''' <param name="fontSize">文字の大きさ(pt)</param>
         ''' <param name="marginLeft">左の余白(inch)</param>
         ''' <param name="marginRight">右の余白(inch)</param>
-        Public Sub JustifyFull(ByVal ctrl As ARTextControl, ByVal shrink As Boolean, ByVal fontSize As Single, ByVal marginLeft As Single, ByVal marginRight As Single)
+        Public Sub JustifyFull(ByVal ctrl As ARTextControl, ByVal shrink As Boolean, ByVal fontSize As Single, Optional ByVal marginLeft As Single = 0!, Optional ByVal marginRight As Single = 0!)
             If ctrl Is Nothing OrElse fontSize <= 0 Then
                 Return
             End If

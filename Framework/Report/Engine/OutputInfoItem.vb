@@ -17,6 +17,12 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
         Public Property UserContext As UserContextData
         ''' <summary>部数</summary>
         Public Property Busu As Integer = 1
+        ''' <summary>帳票の種類</summary>
+        Public Property ReportSyurui As ReportSyurui
+        ''' <summary>カラーで出力する帳票の場合True</summary>
+        Public Property IsColor As Boolean
+        ''' <summary>プレビューのページ一覧（Nothing はページ番号の一覧）</summary>
+        Public Property PageTree As PageTreeData
 
     End Class
 

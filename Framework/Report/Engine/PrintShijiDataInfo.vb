@@ -21,6 +21,15 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
             m_Items.Add(item)
         End Sub
 
+        ''' <summary>
+        ''' 帳票をプレビューのページ一覧と共に出力対象に加える
+        ''' </summary>
+        ''' <param name="pageTree">ページ一覧（Nothing は一覧なし）</param>
+        Public Sub Add(ByVal pageTree As PageTreeData, ByVal className As String, ByVal parameter As Object, ByVal customize As Object)
+            Add(className, parameter, customize)
+            m_Items(m_Items.Count - 1).PageTree = pageTree
+        End Sub
+
         ''' <summary>加えた順の出力情報</summary>
         Public ReadOnly Property OutputInfos As OutputInfoItem()
             Get

@@ -20,6 +20,24 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
         FormAnd2Pdf = 6
         ''' <summary>財務帳票</summary>
         Zai = 7
+        ''' <summary>財務帳票（Zai）</summary>
+        Zaimu = Zai
+        ''' <summary>帳票の閲覧画面（プレビュー）</summary>
+        Berth = Preview
+    End Enum
+
+    ''' <summary>
+    ''' 印刷の区分（ReportController.ReportStart に渡す。この端末では出力を変えない）
+    ''' </summary>
+    Public Enum PrintSyurui
+        ''' <summary>財務帳票</summary>
+        Zaimu = 0
+        ''' <summary>帳票印刷</summary>
+        ReportPrint = 1
+        ''' <summary>みなし</summary>
+        Minashi = 2
+        ''' <summary>区分 1・2・3 の帳票</summary>
+        Print1_Mh2_Th3 = 3
     End Enum
 
     ''' <summary>
@@ -77,6 +95,16 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
             Dim setting As New PrintSetting()
             setting.PrinterName = If(String.IsNullOrEmpty(printerName), DefaultPrinter, printerName)
             setting.Color = ReportCommonInfo.Instance.Color
+            Try
+                Dim printer As New System.Drawing.Printing.PrinterSettings()
+                If Not String.IsNullOrEmpty(setting.PrinterName) Then
+                    printer.PrinterName = setting.PrinterName
+                End If
+                setting.DuplexPrint = printer.IsValid AndAlso printer.CanDuplex
+            Catch ex As Exception
+                ' この端末にプリンタがない
+                setting.DuplexPrint = False
+            End Try
             Return setting
         End Function
 
@@ -89,6 +117,8 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
         Public Property PrinterName As String = String.Empty
         ''' <summary>カラー印刷する場合True</summary>
         Public Property Color As Boolean
+        ''' <summary>プリンタが両面印刷できる場合True</summary>
+        Public Property DuplexPrint As Boolean
     End Class
 
 End Namespace

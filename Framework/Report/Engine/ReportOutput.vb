@@ -18,7 +18,11 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
         ''' <summary>
         ''' 帳票を作って出力し、書いたファイルを返す
         ''' </summary>
-        Friend Shared Function Execute(ByVal userContext As UserContextData, ByVal infos As IEnumerable(Of OutputInfoItem), ByVal kind As OutputSyurui) As List(Of String)
+        ''' <param name="showMaxPage">ページ番号に総ページ数を付ける（n / N）</param>
+        ''' <param name="manualProgress">True：進捗は帳票が進める。False：帳票ごとに作ったページ数を進捗にする</param>
+        ''' <param name="printButtonVisible">プレビューに印刷のボタンを出す</param>
+        ''' <param name="pageListVisible">プレビューにページ一覧を出す</param>
+        Friend Shared Function Execute(ByVal userContext As UserContextData, ByVal infos As IEnumerable(Of OutputInfoItem), ByVal kind As OutputSyurui, Optional ByVal showMaxPage As Boolean = False, Optional ByVal manualProgress As Boolean = False, Optional ByVal printButtonVisible As Boolean = True, Optional ByVal pageListVisible As Boolean = False) As List(Of String)
             ReportCommonInfo.Instance.OutputSyurui = kind
             Dim files As New List(Of String)()
             Dim document As New SectionDocument()
@@ -57,9 +61,17 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
                         End If
                     End If
                 Next
+                If Not manualProgress Then
+                    ReportCommonInfo.Instance.ProgressCurrentValue = document.Pages.Count
+                End If
             Next
             If document.Pages.Count = 0 Then
                 Return files
+            End If
+            If showMaxPage Then
+                For i As Integer = 0 To document.Pages.Count - 1
+                    document.Pages(i).Items.Add(New GrapeCity.ActiveReports.Document.Section.PageItem With {.Kind = "PageNo", .Name = "PageNo", .Text = String.Format("{0} / {1}", i + 1, document.Pages.Count)})
+                Next
             End If
             Select Case kind
                 Case OutputSyurui.Pdf
@@ -71,7 +83,8 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
             End Select
             files.Add(document.LastOutputPath)
             If kind = OutputSyurui.Preview Then
-                ShowPreview(document)
+                Dim tree As PageTreeData = infos.Select(Function(i) i.PageTree).FirstOrDefault(Function(t) t IsNot Nothing)
+                ShowPreview(document, printButtonVisible, pageListVisible, tree)
             End If
             Return files
         End Function
@@ -127,8 +140,11 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
             Return name
         End Function
 
-        ''' <summary>プレビュー：ページの内容を読み取り専用の画面で見せる</summary>
-        Private Shared Sub ShowPreview(ByVal document As SectionDocument)
+        ''' <summary>
+        ''' プレビュー：ページの内容を読み取り専用の画面で見せる。印刷のボタンは帳票をもう一度印刷し、
+        ''' ページ一覧はそのページの先頭へ移る。
+        ''' </summary>
+        Private Shared Sub ShowPreview(ByVal document As SectionDocument, ByVal printButtonVisible As Boolean, ByVal pageListVisible As Boolean, ByVal tree As PageTreeData)
             Using frm As New Form()
                 frm.Text = document.Name
                 frm.Size = New System.Drawing.Size(900, 700)
@@ -142,9 +158,54 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
                 box.Font = New System.Drawing.Font(System.Drawing.FontFamily.GenericMonospace, 9)
                 box.Text = document.ToText().Replace(vbLf, vbCrLf).Replace(vbCr & vbCrLf, vbCrLf)
                 frm.Controls.Add(box)
+                If pageListVisible Then
+                    Dim pages As New TreeView()
+                    pages.Dock = DockStyle.Left
+                    pages.Width = 160
+                    If tree Is Nothing Then
+                        For i As Integer = 1 To document.Pages.Count
+                            pages.Nodes.Add(New TreeNode(String.Format("{0} ページ", i)) With {.Tag = i})
+                        Next
+                    Else
+                        pages.Nodes.Add(TreeNodeOf(tree))
+                        pages.ExpandAll()
+                    End If
+                    AddHandler pages.AfterSelect,
+                        Sub(sender As Object, e As TreeViewEventArgs)
+                            Dim at As Integer = PageStart(box.Text, CInt(e.Node.Tag))
+                            If at >= 0 Then
+                                box.SelectionStart = at
+                                box.SelectionLength = 0
+                                box.ScrollToCaret()
+                            End If
+                        End Sub
+                    frm.Controls.Add(pages)
+                End If
+                If printButtonVisible Then
+                    Dim print As New Button()
+                    print.Text = "印刷"
+                    print.Dock = DockStyle.Top
+                    AddHandler print.Click, Sub(sender As Object, e As EventArgs) document.Print(False, False)
+                    frm.Controls.Add(print)
+                End If
                 frm.ShowDialog()
             End Using
         End Sub
+
+        ''' <summary>ページ一覧の項目を画面の木の項目にする（Tag はページ）</summary>
+        Private Shared Function TreeNodeOf(ByVal data As PageTreeData) As TreeNode
+            Dim node As New TreeNode(data.Text) With {.Tag = data.Page}
+            For Each child As PageTreeData In data.Node
+                node.Nodes.Add(TreeNodeOf(child))
+            Next
+            Return node
+        End Function
+
+        ''' <summary>プレビューの文字で page ページ目が始まる位置（なければ -1）</summary>
+        Private Shared Function PageStart(ByVal text As String, ByVal page As Integer) As Integer
+            Dim m As Match = Regex.Match(text, "^=+ *Page " & page & "\b.*$", RegexOptions.Multiline)
+            Return If(m.Success, m.Index, -1)
+        End Function
 
     End Class
 

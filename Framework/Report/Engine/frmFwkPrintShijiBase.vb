@@ -15,7 +15,75 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
             Horizontal = 1
             Ascending = 2
             Descending = 3
+            ''' <summary>縦（Vertical）</summary>
+            Tate = Vertical
+            ''' <summary>横（Horizontal）</summary>
+            Yoko = Horizontal
+            ''' <summary>昇順（Ascending）</summary>
+            Ascend = Ascending
+            ''' <summary>昇順（Ascending）</summary>
+            ASC = Ascending
+            ''' <summary>降順（Descending）</summary>
+            Desc = Descending
+            ''' <summary>東西（Horizontal）</summary>
+            OutputEastWest = Horizontal
+            ''' <summary>下へ（Vertical）</summary>
+            Down = Vertical
+            ''' <summary>上から下へ（Vertical）</summary>
+            UpToDown = Vertical
+            ''' <summary>縦（Vertical）</summary>
+            VerticalDisable = Vertical
+            ''' <summary>明細順（Vertical）</summary>
+            Detail = Vertical
+            ''' <summary>右へ（Horizontal）</summary>
+            Right = Horizontal
+            ''' <summary>左から右へ（Horizontal）</summary>
+            FromLeftToRight = Horizontal
+            ''' <summary>逆順（Descending）</summary>
+            Reverse = Descending
+            ''' <summary>降順（Descending）</summary>
+            OUTPUT_ORDER_DESC = Descending
+            ''' <summary>一方向（Vertical）</summary>
+            ONE_DIRECTION = Vertical
         End Enum
+
+        ''' <summary>
+        ''' 帳票一覧シート(ReportListSheet)の列。部数の列は画面により別の名前で呼ばれる。
+        ''' </summary>
+        Public Enum ColumnShurui
+            ''' <summary>編集クラス名</summary>
+            ClassName = 0
+            ''' <summary>帳票グループコード</summary>
+            GroupCode = 1
+            ''' <summary>帳票名</summary>
+            ReportName = 2
+            ''' <summary>帳票定義体名</summary>
+            FormName = 3
+            ''' <summary>提出用の部数</summary>
+            Teishutsu = 4
+            ''' <summary>控用の部数</summary>
+            Hikae = 5
+            ''' <summary>事務所控の部数</summary>
+            JimushoHikae = 6
+            ''' <summary>重面の部数</summary>
+            Jumen = 7
+            ''' <summary>その他1（既定は部数）</summary>
+            Etc1 = 8
+            ''' <summary>その他2</summary>
+            Etc2 = 9
+            ''' <summary>並び順</summary>
+            SortNo = 10
+            Busu = Etc1
+            CheckBox = Etc1
+            ListPrintKbn = Etc1
+            Print = Etc1
+            Sel = Etc1
+            Zasshi = Etc1
+            mSort = SortNo
+        End Enum
+
+        ''' <summary>帳票一覧の列名（ColumnShurui の順）</summary>
+        Private Shared ReadOnly ReportListColumns As String() = {"ClassName1", "GroupCode", "ReportName", "FormName", "Teishutsu", "Hikae", "JimushoHikae", "Jumen", "Etc1", "Etc2", "SortNo"}
 
 #Region "Controls"
         Protected Friend WithEvents uclHeader As JalnorexHeaderControl
@@ -50,6 +118,8 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
         Protected Friend WithEvents lblMultiPageColon As JalnorexLabel
         Protected Friend WithEvents optSinglePage As JalnorexRadioButton
         Protected Friend WithEvents optMultiPage As JalnorexRadioButton
+        ''' <summary>出力する帳票の一覧（部数などの列）</summary>
+        Protected Friend WithEvents shtReportList As ReportListSheetControl
 #End Region
 
         Public Sub New()
@@ -90,12 +160,14 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
             Me.lblMultiPageColon = New JalnorexLabel()
             Me.optSinglePage = New JalnorexRadioButton()
             Me.optMultiPage = New JalnorexRadioButton()
+            Me.shtReportList = New ReportListSheetControl()
             Me.SuspendLayout()
 
             Me.uclHeader.Dock = DockStyle.Top
             Me.uclHeader.Name = "uclHeader"
             Me.uclFunction.Dock = DockStyle.Bottom
             Me.uclFunction.Name = "uclFunction"
+            Me.uclFunction.F8KeyText = "ﾌﾟﾘﾝﾀ設定"
             Me.uclFunction.F9KeyText = "印刷"
             Me.uclFunction.F12KeyText = "終了"
             Me.JalnorexStatusBar1.Dock = DockStyle.Bottom
@@ -108,25 +180,25 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
             SetLabel(Me.lblOutput, "lblOutput", "出力", 0, 5)
             SetLabel(Me.lblOutputColon, "lblOutputColon", "：", 60, 5)
             SetOption(Me.optPreview, "optPreview", "プレビュー", 80, 5)
-            SetOption(Me.optDirectPrint, "optDirectPrint", "印刷", 200, 5)
+            SetOption(Me.optPrintOut, "optPrintOut", "印刷", 200, 5)
             SetOption(Me.optPdf, "optPdf", "PDF", 300, 5)
             SetOption(Me.optExcel, "optExcel", "Excel", 380, 5)
             SetOption(Me.optDirectPrintA3, "optDirectPrintA3", "A3印刷", 200, 32)
             Me.optDirectPrintA3.Visible = False
             Me.optExcel.Visible = False
             Me.optPreview.Checked = True
-            Me.pnlOutputShurui.Controls.AddRange(New Control() {Me.lblOutput, Me.lblOutputColon, Me.optPreview, Me.optDirectPrint, Me.optPdf, Me.optExcel, Me.optDirectPrintA3})
+            Me.pnlOutputShurui.Controls.AddRange(New Control() {Me.lblOutput, Me.lblOutputColon, Me.optPreview, Me.optPrintOut, Me.optPdf, Me.optExcel, Me.optDirectPrintA3})
 
-            ' 用紙
+            ' 印刷の方法（派生画面の多くはフォーム印刷を既定にする）
             Me.pnlPrintShurui.Name = "pnlPrintShurui"
             Me.pnlPrintShurui.Location = New System.Drawing.Point(540, 160)
             Me.pnlPrintShurui.Size = New System.Drawing.Size(460, 35)
-            SetLabel(Me.lblPrint, "lblPrint", "用紙", 0, 5)
+            SetLabel(Me.lblPrint, "lblPrint", "印刷方法", 0, 5)
             SetLabel(Me.lblPrintColon, "lblPrintColon", "：", 60, 5)
-            SetOption(Me.optPrintOut, "optPrintOut", "白紙", 80, 5)
-            SetOption(Me.optFormPrint, "optFormPrint", "専用用紙", 200, 5)
-            Me.optPrintOut.Checked = True
-            Me.pnlPrintShurui.Controls.AddRange(New Control() {Me.lblPrint, Me.lblPrintColon, Me.optPrintOut, Me.optFormPrint})
+            SetOption(Me.optFormPrint, "optFormPrint", "フォーム印刷", 80, 5)
+            SetOption(Me.optDirectPrint, "optDirectPrint", "直接印刷", 200, 5)
+            Me.optFormPrint.Checked = True
+            Me.pnlPrintShurui.Controls.AddRange(New Control() {Me.lblPrint, Me.lblPrintColon, Me.optFormPrint, Me.optDirectPrint})
 
             ' 両面
             Me.pnlDuplex.Name = "pnlDuplex"
@@ -138,6 +210,7 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
             SetOption(Me.optManualDuplex, "optManualDuplex", "手動両面", 200, 5)
             SetOption(Me.optAutoDuplex, "optAutoDuplex", "自動両面", 320, 5)
             Me.optSimplex.Checked = True
+            Me.optAutoDuplex.Visible = False
             Me.pnlDuplex.Controls.AddRange(New Control() {Me.lblDuplex, Me.lblDuplexColon, Me.optSimplex, Me.optManualDuplex, Me.optAutoDuplex})
 
             ' ページ
@@ -162,6 +235,21 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
             Me.JalnorexGroupBox1.Name = "JalnorexGroupBox1"
             Me.JalnorexGroupBox1.Location = New System.Drawing.Point(540, 320)
             Me.JalnorexGroupBox1.Size = New System.Drawing.Size(460, 100)
+            Me.shtReportList.Name = "shtReportList"
+            Me.shtReportList.Dock = DockStyle.Fill
+            Me.shtReportList.MaxRows = 0
+            Me.shtReportList.MaxColumns = ReportListColumns.Length
+            SetReportListCaption(ColumnShurui.ReportName, "帳票名")
+            SetReportListCaption(ColumnShurui.Teishutsu, "提出用")
+            SetReportListCaption(ColumnShurui.Hikae, "控用")
+            SetReportListCaption(ColumnShurui.JimushoHikae, "事務所控")
+            SetReportListCaption(ColumnShurui.Jumen, "重面")
+            SetReportListCaption(ColumnShurui.Etc1, "その他1")
+            For Each hidden As ColumnShurui In New ColumnShurui() {ColumnShurui.ClassName, ColumnShurui.GroupCode, ColumnShurui.FormName, ColumnShurui.Etc2, ColumnShurui.SortNo}
+                Me.shtReportList.Columns(hidden).Hidden = True
+            Next
+            Me.shtReportList.Columns(ColumnShurui.ReportName).Width = 200
+            Me.JalnorexGroupBox1.Controls.Add(Me.shtReportList)
             Me.btnAllSelect.Name = "btnAllSelect"
             Me.btnAllSelect.Text = "全選択"
             Me.btnAllSelect.Location = New System.Drawing.Point(540, 430)
@@ -253,8 +341,343 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
         ''' 印刷指示データの帳票を、選ばれた出力種類で出力する
         ''' </summary>
         Public Sub ReportStartCallingAuto(ByVal info As PrintShijiDataInfo)
-            ReportOutput.Execute(Me.UserContext, info.OutputInfos, SelectedOutputSyurui)
+            ReportOutput.Execute(Me.UserContext, OrderedInfos(info.OutputInfos), SelectedOutputSyurui, IsShowMaxPage, isManualProgressPageUp, PrintButtonVisible, TreeViewVisible)
         End Sub
+
+        ''' <summary>
+        ''' 出力情報の帳票を、選ばれた出力種類で出力する
+        ''' </summary>
+        Public Sub ReportStartCalling(ByVal infos As OutputInfoCollection)
+            ReportOutput.Execute(Me.UserContext, OrderedInfos(infos), SelectedOutputSyurui, IsShowMaxPage, isManualProgressPageUp, PrintButtonVisible, TreeViewVisible)
+        End Sub
+
+        ''' <summary>出力順（降順の場合は加えた順の逆）</summary>
+        Private Function OrderedInfos(ByVal infos As IEnumerable(Of OutputInfoItem)) As List(Of OutputInfoItem)
+            Dim list As New List(Of OutputInfoItem)(infos)
+            If OutputOrderDirection = Direction.Descending Then
+                list.Reverse()
+            End If
+            Return list
+        End Function
+
+#Region "帳票一覧"
+
+        ''' <summary>帳票一覧（テーブル ReportList：ReportName, ClassName1, GroupCode, FormName, 部数の列, SortNo）</summary>
+        Protected m_ReportList As DataSet
+        ''' <summary>帳票一覧のビュー（行の並びはシートの行の並び）</summary>
+        Protected WithEvents m_ReportListView As DataView
+
+        ''' <summary>
+        ''' 帳票グループコードの帳票一覧を読み、シートに並べる。
+        ''' 帳票名は帳票定義体名、部数は「その他1」に1部、他の部数の列は0。
+        ''' </summary>
+        Public Sub GetReportList(ByVal groupCode As String())
+            Dim codes As New ArrayList()
+            If groupCode IsNot Nothing Then
+                codes.AddRange(groupCode)
+            End If
+            Dim result As Jalnorex.Ixvorio.Framework.Data.PrintShijiResultData = New Jalnorex.Ixvorio.Framework.UI.ServiceGateway.FwkPrintShijiLogicGW().GetReportList(Me.UserContext, codes)
+            Dim table As DataTable = NewReportListTable()
+            For Each src As DataRow In result.ReportList.Tables(0).Rows
+                If String.IsNullOrEmpty(Convert.ToString(src("ClassName1"))) Then
+                    Continue For
+                End If
+                table.Rows.Add(Convert.ToString(src("FormName")), Convert.ToString(src("ClassName1")), Convert.ToString(src("GroupCode")), Convert.ToString(src("FormName")), 0, 0, 0, 0, 1, 0, table.Rows.Count + 1)
+            Next
+            SetReportList(table)
+        End Sub
+
+        ''' <summary>帳票グループコード1つの帳票一覧を読み、シートに並べる</summary>
+        Public Sub GetReportList(ByVal groupCode As String)
+            GetReportList(New String() {groupCode})
+        End Sub
+
+        ''' <summary>
+        ''' 画面が決めた帳票を一覧に並べる。使う列（...Use）の部数は1、使わない列は0。
+        ''' </summary>
+        ''' <param name="reports">並べる帳票</param>
+        ''' <param name="isManual">True：登録の一覧を読まずにこの帳票だけを並べる</param>
+        Public Sub GetReportList(ByVal reports As PrintShijiManualSettingInfo(), ByVal isManual As Boolean)
+            Dim table As DataTable = NewReportListTable()
+            For Each info As PrintShijiManualSettingInfo In reports
+                If info Is Nothing Then
+                    Continue For
+                End If
+                table.Rows.Add(info.FormName, info.ClassNameOmote, info.GroupCode, info.FormName,
+                               If(info.TeishutsuUse, 1, 0), If(info.HikaeUse, 1, 0), If(info.JimushoHikaeUse, 1, 0), If(info.JumenUse, 1, 0),
+                               If(info.Etc1Use, 1, 0), If(info.Etc2Use, 1, 0), table.Rows.Count + 1)
+            Next
+            SetReportList(table)
+        End Sub
+
+        ''' <summary>帳票一覧の空のテーブル</summary>
+        Private Shared Function NewReportListTable() As DataTable
+            Dim ds As New DataSet()
+            Dim table As DataTable = ds.Tables.Add("ReportList")
+            table.Columns.Add("ReportName", GetType(String))
+            table.Columns.Add("ClassName1", GetType(String))
+            table.Columns.Add("GroupCode", GetType(String))
+            table.Columns.Add("FormName", GetType(String))
+            For Each name As String In New String() {"Teishutsu", "Hikae", "JimushoHikae", "Jumen", "Etc1", "Etc2", "SortNo"}
+                table.Columns.Add(name, GetType(Integer))
+            Next
+            Return table
+        End Function
+
+        Private Sub SetReportList(ByVal table As DataTable)
+            m_ReportList = table.DataSet
+            m_ReportListView = New DataView(table)
+            FillReportListSheet()
+        End Sub
+
+        Private Sub m_ReportListView_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles m_ReportListView.ListChanged
+            FillReportListSheet()
+        End Sub
+
+        ''' <summary>ビューの行をシートに写す</summary>
+        Private Sub FillReportListSheet()
+            If m_ReportListView Is Nothing Then
+                shtReportList.MaxRows = 0
+                Return
+            End If
+            shtReportList.MaxRows = m_ReportListView.Count
+            For row As Integer = 0 To m_ReportListView.Count - 1
+                For col As Integer = 0 To ReportListColumns.Length - 1
+                    shtReportList(col, row).Value = m_ReportListView(row)(ReportListColumns(col))
+                Next
+            Next
+        End Sub
+
+        ''' <summary>帳票一覧のシート</summary>
+        Public ReadOnly Property ReportListSheet As ReportListSheetControl
+            Get
+                Return shtReportList
+            End Get
+        End Property
+
+        ''' <summary>帳票一覧の row 行目の列の値（部数など、空は0）</summary>
+        Public Property ReportListSheet(ByVal row As Integer, ByVal column As ColumnShurui) As Integer
+            Get
+                Dim value As Object = shtReportList(CInt(column), row).Value
+                Dim result As Integer
+                If value Is Nothing OrElse IsDBNull(value) OrElse Not Integer.TryParse(Convert.ToString(value), result) Then
+                    Return 0
+                End If
+                Return result
+            End Get
+            Set(ByVal value As Integer)
+                shtReportList(CInt(column), row).Value = value
+            End Set
+        End Property
+
+        ''' <summary>帳票一覧の編集クラス名 className の行の列の値（行がなければ0）</summary>
+        Public Property ReportListSheet(ByVal className As String, ByVal column As ColumnShurui) As Integer
+            Get
+                Dim row As Integer = FindReportListRow(className)
+                Return If(row < 0, 0, ReportListSheet(row, column))
+            End Get
+            Set(ByVal value As Integer)
+                Dim row As Integer = FindReportListRow(className)
+                If row >= 0 Then
+                    ReportListSheet(row, column) = value
+                End If
+            End Set
+        End Property
+
+        Private Function FindReportListRow(ByVal className As String) As Integer
+            For row As Integer = 0 To shtReportList.MaxRows - 1
+                If String.Equals(Convert.ToString(shtReportList(CInt(ColumnShurui.ClassName), row).Value), className, StringComparison.Ordinal) Then
+                    Return row
+                End If
+            Next
+            Return -1
+        End Function
+
+        ''' <summary>帳票一覧で編集クラス名 className の行の帳票名（行がなければ空、設定は無視）</summary>
+        Public Property ChangeReportName(ByVal className As String) As String
+            Get
+                Dim row As Integer = FindReportListRow(className)
+                Return If(row < 0, String.Empty, Convert.ToString(shtReportList(CInt(ColumnShurui.ReportName), row).Value))
+            End Get
+            Set(ByVal value As String)
+                Dim row As Integer = FindReportListRow(className)
+                If row >= 0 Then
+                    shtReportList(CInt(ColumnShurui.ReportName), row).Value = value
+                End If
+            End Set
+        End Property
+
+        ''' <summary>出力種類の選択を既定（プレビュー）に戻す</summary>
+        Protected Sub SetOutputType()
+            optPreview.Checked = True
+        End Sub
+
+        ''' <summary>「その他1」の列の見出し</summary>
+        Public Property Etc1Caption As String
+            Get
+                Return shtReportList.Columns(ColumnShurui.Etc1).Caption
+            End Get
+            Set(ByVal value As String)
+                SetReportListCaption(ColumnShurui.Etc1, value)
+            End Set
+        End Property
+
+        ''' <summary>「その他1」の列を表示する場合True</summary>
+        Public Property Etc1Visible As Boolean
+            Get
+                Return Not shtReportList.Columns(ColumnShurui.Etc1).Hidden
+            End Get
+            Set(ByVal value As Boolean)
+                shtReportList.Columns(ColumnShurui.Etc1).Hidden = Not value
+            End Set
+        End Property
+
+        ''' <summary>控用の列を表示する場合True</summary>
+        Public Property HikaeVisible As Boolean
+            Get
+                Return Not shtReportList.Columns(ColumnShurui.Hikae).Hidden
+            End Get
+            Set(ByVal value As Boolean)
+                shtReportList.Columns(ColumnShurui.Hikae).Hidden = Not value
+            End Set
+        End Property
+
+        ''' <summary>事務所控の列を表示する場合True</summary>
+        Public Property JimushoHikaeVisible As Boolean
+            Get
+                Return Not shtReportList.Columns(ColumnShurui.JimushoHikae).Hidden
+            End Get
+            Set(ByVal value As Boolean)
+                shtReportList.Columns(ColumnShurui.JimushoHikae).Hidden = Not value
+            End Set
+        End Property
+
+        ''' <summary>重面の列を表示する場合True</summary>
+        Public Property JumenVisible As Boolean
+            Get
+                Return Not shtReportList.Columns(ColumnShurui.Jumen).Hidden
+            End Get
+            Set(ByVal value As Boolean)
+                shtReportList.Columns(ColumnShurui.Jumen).Hidden = Not value
+            End Set
+        End Property
+
+        ''' <summary>提出用の列を表示する場合True</summary>
+        Public Property TeishutsuVisible As Boolean
+            Get
+                Return Not shtReportList.Columns(ColumnShurui.Teishutsu).Hidden
+            End Get
+            Set(ByVal value As Boolean)
+                shtReportList.Columns(ColumnShurui.Teishutsu).Hidden = Not value
+            End Set
+        End Property
+
+        ''' <summary>印刷項目（帳票一覧）を表示する場合True</summary>
+        Public Property PrintItemVisible As Boolean
+            Get
+                Return JalnorexGroupBox1.Visible
+            End Get
+            Set(ByVal value As Boolean)
+                JalnorexGroupBox1.Visible = value
+            End Set
+        End Property
+
+        ''' <summary>ページ番号に総ページ数を付ける（n / N）場合True</summary>
+        Public Property IsShowMaxPage As Boolean
+
+        ''' <summary>進捗（ReportCommonInfo.ProgressCurrentValue）を帳票が自分で進める場合True（Falseは帳票ごとに作ったページ数）</summary>
+        Public Property isManualProgressPageUp As Boolean
+
+        ''' <summary>プレビューの画面に印刷のボタンを出す場合True</summary>
+        Public Property PrintButtonVisible As Boolean = True
+
+        ''' <summary>プレビューの画面にページ一覧を出す場合True</summary>
+        Public Property TreeViewVisible As Boolean
+
+        ''' <summary>自動両面を選べる場合True</summary>
+        Public Property AutoDuplexUse As Boolean
+            Get
+                Return optAutoDuplex.Visible
+            End Get
+            Set(ByVal value As Boolean)
+                optAutoDuplex.Visible = value
+                If Not value AndAlso optAutoDuplex.Checked Then
+                    optSimplex.Checked = True
+                End If
+            End Set
+        End Property
+
+        ''' <summary>印字位置（欄外設定、F7）を使える場合True</summary>
+        Public Property PrintPositionVisible As Boolean
+            Get
+                Return uclFunction.F7Enabled
+            End Get
+            Set(ByVal value As Boolean)
+                uclFunction.F7Enabled = value
+                If Not value Then
+                    uclFunction.F7KeyText = String.Empty
+                End If
+            End Set
+        End Property
+
+        ''' <summary>「その他1」の列の文字</summary>
+        Public Property Etc1Font As System.Drawing.Font
+            Get
+                Return shtReportList.Columns(ColumnShurui.Etc1).Font
+            End Get
+            Set(ByVal value As System.Drawing.Font)
+                shtReportList.Columns(ColumnShurui.Etc1).Font = value
+            End Set
+        End Property
+
+        Private Sub SetReportListCaption(ByVal column As ColumnShurui, ByVal caption As String)
+            shtReportList.Columns(column).Caption = caption
+        End Sub
+
+#End Region
+
+#Region "プリンタ設定"
+
+        ''' <summary>プリンタ設定の画面を閉じたときに発生する（isCancel：取り消した場合True）</summary>
+        Public Event PrinterSettingChanged(ByVal isCancel As Boolean)
+
+        ''' <summary>
+        ''' F8：プリンタ設定の画面を開き、閉じたら PrinterSettingChanged を発生させる
+        ''' </summary>
+        Private Sub frmFwkPrintShijiBase_F8KeyDown() Handles Me.F8KeyDown
+            Dim isCancel As Boolean = True
+            Try
+                Using dlg As New PrintDialog()
+                    dlg.PrinterSettings = New System.Drawing.Printing.PrinterSettings()
+                    isCancel = dlg.ShowDialog(Me) <> DialogResult.OK
+                End Using
+            Catch ex As InvalidOperationException
+                ' この端末にプリンタがない
+                isCancel = True
+            End Try
+            RaiseEvent PrinterSettingChanged(isCancel)
+        End Sub
+
+#End Region
+
+    End Class
+
+    ''' <summary>
+    ''' 印刷指示画面の帳票一覧のシート（列は frmFwkPrintShijiBase.ColumnShurui の順）
+    ''' </summary>
+    Public Class ReportListSheetControl
+        Inherits JalnorexSheet
+
+        ''' <summary>選ばれている行の帳票の編集クラス名（行がなければ空）</summary>
+        Public ReadOnly Property CellText As String
+            Get
+                If MaxRows = 0 Then
+                    Return String.Empty
+                End If
+                Dim row As Integer = Math.Min(Math.Max(0, ActivePosition.Row), MaxRows - 1)
+                Return Convert.ToString(Me(CInt(frmFwkPrintShijiBase.ColumnShurui.ClassName), row).Value)
+            End Get
+        End Property
 
     End Class
 

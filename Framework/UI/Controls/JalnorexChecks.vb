@@ -6,7 +6,14 @@ Namespace Jalnorex.Ixvorio.Framework.UI
     ''' チェックボックス
     ''' </summary>
     Public Class JalnorexCheckEditor
-        Inherits System.Windows.Forms.CheckBox
+        Inherits Infragistics.Win.UltraWinEditors.UltraCheckEditor
+        Implements ISupportInitialize
+
+        ''' <summary>デザイナーの初期化の開始・終了(することはありません)</summary>
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
 
         Private m_Appearance As Infragistics.Win.Appearance
         Private m_BackColorInternal As Color = Color.Empty
@@ -21,6 +28,9 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                 If value IsNot Nothing Then value.ApplyTo(Me)
             End Set
         End Property
+
+        ''' <summary>枠の種類(設定値として保持します)</summary>
+        Public Property BorderStyle As Infragistics.Win.UIElementBorderStyle
 
         Public Property BackColorInternal As Color
             Get

@@ -8,6 +8,13 @@ Namespace Jalnorex.Ixvorio.Framework.UI
     ''' </summary>
     Public Class JalnorexPanel
         Inherits System.Windows.Forms.Panel
+        Implements ISupportInitialize
+
+        ''' <summary>デザイナーの初期化の開始・終了(することはありません)</summary>
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
     End Class
 
     ''' <summary>
@@ -231,8 +238,35 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Horizontal
             Vertical
             Horizon = Horizontal
+            Virtical = Vertical
             VerticalLine = Vertical
             Box
+            All = Box
+            Bottom = Horizontal
+            Bottom_Line = Horizontal
+            CenterLine = Horizontal
+            Dashed = Horizontal
+            Dot = Horizontal
+            DoubleHorizonalRight = Horizontal
+            Doubles = Horizontal
+            EmptyCellFill = Box
+            FullRectangle = Box
+            H1 = Horizontal
+            Holizontal = Horizontal
+            Holizontal_Bold = Horizontal
+            Horizonal = Horizontal
+            Horizontal_Line = Horizontal
+            Kakko = Box
+            Left = Vertical
+            Pointed1 = Horizontal
+            Rectangle = Box
+            Right = Vertical
+            RoundCorners = Box
+            SideLine = Vertical
+            Solid1 = Horizontal
+            TopLeftCorner = Box
+            VerticalDots = Vertical
+            Vertical_Line = Vertical
         End Enum
 
         Private m_LineColor As Color = Color.Black

@@ -271,6 +271,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         End Sub
 
         Public Property DisplayFormat As NumberDisplayFormat
+        ''' <summary>入力補助の電卓の設定</summary>
+        Public ReadOnly Property DropDownCalculator As New GrapeCity.Win.Input.Calculator()
         Public Shadows Property Format As NumberDisplayFormat
         Public Property Spin As GrapeCity.Win.Input.Spin
         Public Property TextMargins As Margins
@@ -278,7 +280,16 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Public Property ValueSign As ValueSign
         Public Property MaxValue As Decimal = Decimal.MaxValue
         Public Property MinValue As Decimal = Decimal.MinValue
+        ''' <summary>値の数値(未入力は 0)。0 以外を設定すると Value になります(デザイナーの 0 の設定は未入力のままにします)</summary>
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
         Public Property CalculateValue As Decimal
+            Get
+                Return If(m_Value.HasValue, m_Value.Value, 0D)
+            End Get
+            Set(value As Decimal)
+                If value <> 0D Then Me.Value = value
+            End Set
+        End Property
         Public Property NegativeColor As Color = Color.Empty
         Public Property FocusNegativeColor As Color = Color.Empty
         Public Property IsUseTenKeyDecimalReplace As Boolean
@@ -384,7 +395,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
     ''' 選択入力欄(コンボボックス)。項目は ComboItem、Value は選択項目の値です。
     ''' </summary>
     Public Class JalnorexComboEditor
-        Inherits System.Windows.Forms.ComboBox
+        Inherits GrapeCity.Win.Input.Combo
         Implements IJalnorexErrorControl, ISupportInitialize
 
         ''' <summary>選択項目(値)が変わった</summary>
@@ -446,7 +457,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
         ''' <summary>選択項目の値(ComboItem の Value、なければ文字)</summary>
         <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
-        Public Property Value As Object
+        Public Overrides Property Value As Object
             Get
                 Dim item As ComboItem = TryCast(Me.SelectedItem, ComboItem)
                 If item IsNot Nothing Then Return item.Value
@@ -518,6 +529,19 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             m_IsError = False
         End Sub
 
+
+        ''' <summary>表示されている文字(選択項目の文字、なければ入力された文字)</summary>
+        <Browsable(False)>
+        Public ReadOnly Property DisplayText As String
+            Get
+                Return If(Me.SelectedItem IsNot Nothing, Me.SelectedItem.ToString(), Me.Text)
+            End Get
+        End Property
+
+        ''' <summary>項目をすべて消します</summary>
+        Public Sub Clear()
+            Me.Items.Clear()
+        End Sub
 
         ''' <summary>利用者が選択を変えたか</summary>
         <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>

@@ -492,6 +492,60 @@ Namespace Jalnorex.Ixvorio.Framework.UI
     ''' <summary>
     ''' 保存先ファイルを選ぶダイアログ(リモート接続時に使う画面)
     ''' </summary>
+    ''' <summary>
+    ''' ファイルを開くダイアログ
+    ''' </summary>
+    Public Class JalnorexOpenFileDialog
+        Implements IDisposable
+
+        Private ReadOnly m_Dialog As New OpenFileDialog()
+
+        Public Property FileName As String
+            Get
+                Return m_Dialog.FileName
+            End Get
+            Set(value As String)
+                m_Dialog.FileName = value
+            End Set
+        End Property
+
+        Public Property Filter As String
+            Get
+                Return m_Dialog.Filter
+            End Get
+            Set(value As String)
+                m_Dialog.Filter = value
+            End Set
+        End Property
+
+        Public Property InitialDirectory As String
+            Get
+                Return m_Dialog.InitialDirectory
+            End Get
+            Set(value As String)
+                m_Dialog.InitialDirectory = value
+            End Set
+        End Property
+
+        Public Property Title As String
+            Get
+                Return m_Dialog.Title
+            End Get
+            Set(value As String)
+                m_Dialog.Title = value
+            End Set
+        End Property
+
+        Public Function ShowDialog() As DialogResult
+            Return m_Dialog.ShowDialog()
+        End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            m_Dialog.Dispose()
+        End Sub
+
+    End Class
+
     Public Class JalnorexSaveFileDialog
         Implements IDisposable
 

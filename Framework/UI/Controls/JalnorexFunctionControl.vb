@@ -40,6 +40,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Public Text As String = ""
             Public Enabled As Boolean = True
             Public ToolTip As String = ""
+            Public Highlight As Boolean
         End Class
 
         Private ReadOnly m_Keys As New Dictionary(Of String, KeyInfo)(StringComparer.OrdinalIgnoreCase)
@@ -153,6 +154,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                 m_Buttons(i).Text = k.Text
                 m_Buttons(i).Enabled = k.Enabled AndAlso k.Text <> ""
                 m_ToolTip.SetToolTip(m_Buttons(i), k.ToolTip)
+                m_Buttons(i).BackColor = If(k.Highlight, Color.Gold, m_Buttons(i).BackColorInternal)
             Next
         End Sub
 
@@ -167,6 +169,50 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                 If b IsNot Nothing Then b.Font = Me.Font
             Next
         End Sub
+
+        ''' <summary>F8 のボタンを目立たせて表示するか</summary>
+        <DefaultValue(False), Category("Jalnorex")>
+        Public Property F8Highlight As Boolean
+            Get
+                Return GetKey("F8").Highlight
+            End Get
+            Set(value As Boolean)
+                GetKey("F8").Highlight = value : RefreshButtons()
+            End Set
+        End Property
+
+        ''' <summary>F9 のボタンを目立たせて表示するか</summary>
+        <DefaultValue(False), Category("Jalnorex")>
+        Public Property F9Highlight As Boolean
+            Get
+                Return GetKey("F9").Highlight
+            End Get
+            Set(value As Boolean)
+                GetKey("F9").Highlight = value : RefreshButtons()
+            End Set
+        End Property
+
+        ''' <summary>F11 のボタンを目立たせて表示するか</summary>
+        <DefaultValue(False), Category("Jalnorex")>
+        Public Property F11Highlight As Boolean
+            Get
+                Return GetKey("F11").Highlight
+            End Get
+            Set(value As Boolean)
+                GetKey("F11").Highlight = value : RefreshButtons()
+            End Set
+        End Property
+
+        ''' <summary>F12 のボタンを目立たせて表示するか</summary>
+        <DefaultValue(False), Category("Jalnorex")>
+        Public Property F12Highlight As Boolean
+            Get
+                Return GetKey("F12").Highlight
+            End Get
+            Set(value As Boolean)
+                GetKey("F12").Highlight = value : RefreshButtons()
+            End Set
+        End Property
 
         <DefaultValue(""), Category("Jalnorex")>
         Public Property F1KeyText As String

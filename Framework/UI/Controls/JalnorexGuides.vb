@@ -30,6 +30,17 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             TopRight = 4
             Left = 5
             GuideCustom = 6
+            None = 0
+            Normal = 0
+            CurrentPos = 0
+            DisplaceScreen = 0
+            AutoOneRowMulti = 0
+            Temporary = 0
+            Bottom = 1
+            BottomRight = 2
+            Top_Left = 3
+            Right = 4
+            左 = 5
         End Enum
 
         ''' <summary>ガイドの列の表示設定</summary>
@@ -420,6 +431,9 @@ Namespace Jalnorex.Ixvorio.Framework.UI
     Public Class JalnorexResultTextEditor
         Inherits JalnorexTextEditor
 
+        ''' <summary>上書き(IsOverWrite)が切り替わったときに発生します</summary>
+        Public Event OverWriteCheckedChanged()
+
         Private m_IsOverWrite As Boolean
 
         ''' <summary>計算結果を手入力で上書きしているか</summary>
@@ -428,8 +442,10 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                 Return m_IsOverWrite
             End Get
             Set(value As Boolean)
+                Dim changed As Boolean = (m_IsOverWrite <> value)
                 m_IsOverWrite = value
                 Me.ReadOnly = Not value
+                If changed Then RaiseEvent OverWriteCheckedChanged()
             End Set
         End Property
 
@@ -441,6 +457,9 @@ Namespace Jalnorex.Ixvorio.Framework.UI
     Public Class JalnorexResultNumericEditor
         Inherits JalnorexNumericEditor
 
+        ''' <summary>上書き(IsOverWrite)が切り替わったときに発生します</summary>
+        Public Event OverWriteCheckedChanged()
+
         Private m_IsOverWrite As Boolean
 
         Public Property IsOverWrite As Boolean
@@ -448,8 +467,10 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                 Return m_IsOverWrite
             End Get
             Set(value As Boolean)
+                Dim changed As Boolean = (m_IsOverWrite <> value)
                 m_IsOverWrite = value
                 Me.ReadOnly = Not value
+                If changed Then RaiseEvent OverWriteCheckedChanged()
             End Set
         End Property
 

@@ -9,6 +9,21 @@ Namespace Jalnorex.Ixvorio.Framework.UI
     Public Class JalnorexLabel
         Inherits System.Windows.Forms.Label
 
+        ''' <summary>グラデーションの二つ目の色(設定値として保持します)</summary>
+        Public Property BackColor2 As Color = Color.Empty
+        ''' <summary>読み取り専用の表示か(ラベルは入力を受けません。設定値として保持します)</summary>
+        Public Property [ReadOnly] As Boolean
+
+        ''' <summary>文字の周りの余白(幅は左右、高さは上下)</summary>
+        Public Shadows Property Padding As Size
+            Get
+                Return New Size(MyBase.Padding.Left, MyBase.Padding.Top)
+            End Get
+            Set(value As Size)
+                MyBase.Padding = New Padding(value.Width, value.Height, value.Width, value.Height)
+            End Set
+        End Property
+
         Private m_Appearance As Infragistics.Win.Appearance
         Private m_BackColorInternal As Color = Color.Empty
         Private m_BorderStyleOuter As UIElementBorderStyle

@@ -325,6 +325,14 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Down = 1
             Vertical = Down
             Horizontal = Right
+            R = Right
+            D = Down
+            Lengthwise = Down
+            UpToDown = Down
+            moveDown = Down
+            Transversal = Right
+            RightToLeft = Right
+            moveRight = Right
         End Enum
 
         Public Enum LastCellEnter
@@ -361,6 +369,12 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         ''' <summary>セルにデータベースの値を設定します</summary>
         Public Sub SetDBValue(ByVal position As Position, ByVal value As Object)
             Controller.SetDBValue(position, value)
+        End Sub
+
+        ''' <summary>現在のセル(数値セル)に文字の数値を入れます(数値でなければ空)</summary>
+        Public Sub SetTextToNumberEditor(ByVal text As String)
+            Dim d As Decimal
+            ActiveCell.Value = If(Decimal.TryParse(If(text, "").Replace(",", ""), d), CObj(d), Nothing)
         End Sub
 
         ''' <summary>
@@ -532,6 +546,9 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             BottomUp = 2
             Row = Right
             Column = Down
+            East = Right
+            RightToLeft = Right
+            Below = Down
         End Enum
 
         Public Enum LastCellEnter
@@ -559,10 +576,55 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Public Property UseToolTip As Boolean
         Public Property IsUseCustomToolTipInfo As Boolean
         Public Property InvaridF4 As Boolean
-        Public Property Ime As GrapeCity.Win.Input.Ime
         Public Property Shortcuts As New GrapeCity.Win.Input.ShortcutCollection()
+        ''' <summary>選択行を反転色で表示するか(設定値として保持します)</summary>
+        Public Property UseReverseColor As Boolean = True
+
+        ''' <summary>現在のセル(数値セル)に文字の数値を入れます(数値でなければ空)</summary>
+        Public Sub SetTextToNumberEditor(ByVal text As String)
+            Dim d As Decimal
+            ActiveCell.Value = If(Decimal.TryParse(If(text, "").Replace(",", ""), d), CObj(d), Nothing)
+        End Sub
+
+        ''' <summary>
+        ''' 一件(MRow)のセルの値を、一覧のデータ元(DataSource/DataMember)の同じ行の同じ名前の列へ書き戻します
+        ''' (値のないセルは DBNull)。データ元のない一覧、範囲外の行では何もしません。
+        ''' </summary>
+        Public Sub UpdateMRowToDataSet(ByVal mRow As Integer)
+            Dim view As DataView = Nothing
+            If TypeOf DataSource Is DataView Then
+                view = DirectCast(DataSource, DataView)
+            ElseIf TypeOf DataSource Is DataTable Then
+                view = DirectCast(DataSource, DataTable).DefaultView
+            ElseIf TypeOf DataSource Is DataSet Then
+                Dim ds As DataSet = DirectCast(DataSource, DataSet)
+                If DataMember <> "" AndAlso ds.Tables.Contains(DataMember) Then view = ds.Tables(DataMember).DefaultView
+                If DataMember = "" AndAlso ds.Tables.Count > 0 Then view = ds.Tables(0).DefaultView
+            End If
+            If view Is Nothing OrElse mRow < 0 OrElse mRow >= view.Count Then Return
+            For Each col As DataColumn In view.Table.Columns
+                If col.ReadOnly OrElse Not Template.Cells.HasKey(col.ColumnName) Then Continue For
+                Dim v As Object = Me(mRow, col.ColumnName).Value
+                view(mRow)(col.ColumnName) = If(v Is Nothing OrElse (TypeOf v Is String AndAlso CStr(v) = "" AndAlso col.DataType IsNot GetType(String)), DBNull.Value, v)
+            Next
+        End Sub
 
         ''' <summary>セルにデータベースの値を設定します</summary>
+        ''' <summary>
+        ''' セルにデータベースの値を設定します。数値セルの範囲を超える値は設定せず、overflowMessage を表示します。
+        ''' (二つの Boolean は JalnorexSheetEx.SetDBValue と同じく、ここではそれ以上の意味を持たせていません)
+        ''' </summary>
+        Public Sub SetDBValue(ByVal position As MPosition, ByVal value As Object, ByVal flag1 As Boolean, ByVal flag2 As Boolean, ByVal overflowMessage As String)
+            Dim ne As Editors.NumberEditor = TryCast(Me(position).Editor, Editors.NumberEditor)
+            Dim d As Decimal
+            If ne IsNot Nothing AndAlso value IsNot Nothing AndAlso Not IsDBNull(value) _
+                AndAlso Decimal.TryParse(value.ToString(), d) AndAlso (d > ne.MaxValue OrElse d < ne.MinValue) Then
+                MessageBox.Show(overflowMessage, Me.FindForm()?.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Return
+            End If
+            Controller.SetDBValue(position, value)
+        End Sub
+
         Public Sub SetDBValue(ByVal position As MPosition, ByVal value As Object)
             Controller.SetDBValue(position, value)
         End Sub

@@ -21,9 +21,35 @@ Namespace Jalnorex.Ixvorio.Framework.UI
     ''' <summary>
     ''' ツリー入力画面のページ。ページを離れる前の確認(PageBeforeSelect)、表示後の処理(PageAfterSelect)、
     ''' 保存(PageSave)を派生ページで定義します。確認ボタンで次のページへ進みます。
+    ''' 画面のファンクションキー(F1～F12 / Shift+F1～F12)は、表示中のページにも xxKeyDown イベントとして通知されます。
     ''' </summary>
     Public Class TreePageBase2
         Inherits System.Windows.Forms.UserControl
+
+        Public Event F1KeyDown()
+        Public Event F2KeyDown()
+        Public Event F3KeyDown()
+        Public Event F4KeyDown()
+        Public Event F5KeyDown()
+        Public Event F6KeyDown()
+        Public Event F7KeyDown()
+        Public Event F8KeyDown()
+        Public Event F9KeyDown()
+        Public Event F10KeyDown()
+        Public Event F11KeyDown()
+        Public Event F12KeyDown()
+        Public Event SF1KeyDown()
+        Public Event SF2KeyDown()
+        Public Event SF3KeyDown()
+        Public Event SF4KeyDown()
+        Public Event SF5KeyDown()
+        Public Event SF6KeyDown()
+        Public Event SF7KeyDown()
+        Public Event SF8KeyDown()
+        Public Event SF9KeyDown()
+        Public Event SF10KeyDown()
+        Public Event SF11KeyDown()
+        Public Event SF12KeyDown()
 
         Protected Friend WithEvents btnAffirmation As JalnorexButton
 
@@ -56,6 +82,36 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Protected Overridable Function PageCheck() As Boolean
             Return True
         End Function
+
+        ''' <summary>ファンクションキー(番号・Shift)に当たるページのイベントを発生させます</summary>
+        Friend Sub RaiseFunctionKey(ByVal number As Integer, ByVal shift As Boolean)
+            Select Case If(shift, "SF", "F") & number.ToString()
+                Case "F1" : RaiseEvent F1KeyDown()
+                Case "F2" : RaiseEvent F2KeyDown()
+                Case "F3" : RaiseEvent F3KeyDown()
+                Case "F4" : RaiseEvent F4KeyDown()
+                Case "F5" : RaiseEvent F5KeyDown()
+                Case "F6" : RaiseEvent F6KeyDown()
+                Case "F7" : RaiseEvent F7KeyDown()
+                Case "F8" : RaiseEvent F8KeyDown()
+                Case "F9" : RaiseEvent F9KeyDown()
+                Case "F10" : RaiseEvent F10KeyDown()
+                Case "F11" : RaiseEvent F11KeyDown()
+                Case "F12" : RaiseEvent F12KeyDown()
+                Case "SF1" : RaiseEvent SF1KeyDown()
+                Case "SF2" : RaiseEvent SF2KeyDown()
+                Case "SF3" : RaiseEvent SF3KeyDown()
+                Case "SF4" : RaiseEvent SF4KeyDown()
+                Case "SF5" : RaiseEvent SF5KeyDown()
+                Case "SF6" : RaiseEvent SF6KeyDown()
+                Case "SF7" : RaiseEvent SF7KeyDown()
+                Case "SF8" : RaiseEvent SF8KeyDown()
+                Case "SF9" : RaiseEvent SF9KeyDown()
+                Case "SF10" : RaiseEvent SF10KeyDown()
+                Case "SF11" : RaiseEvent SF11KeyDown()
+                Case "SF12" : RaiseEvent SF12KeyDown()
+            End Select
+        End Sub
 
         Friend Sub DoAfterSelect()
             PageAfterSelect()
@@ -93,10 +149,30 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             End Get
         End Property
 
+        ''' <summary>最後のページか(IsLastPage と同じ)</summary>
+        Protected ReadOnly Property IsLastNode As Boolean
+            Get
+                Return IsLastPage
+            End Get
+        End Property
+
         ''' <summary>次のページへ移動します</summary>
         Protected Sub MoveNext()
             If InputForm IsNot Nothing Then InputForm.MoveNext()
         End Sub
+
+        ''' <summary>前のページへ移動します</summary>
+        Protected Sub MovePrevious()
+            If InputForm IsNot Nothing Then InputForm.MovePrevious()
+        End Sub
+
+        ''' <summary>このページを表示している画面のファンクションキー領域(画面がなければ Nothing)</summary>
+        <Browsable(False)>
+        Protected ReadOnly Property FunctionControler As JalnorexFunctionControl
+            Get
+                Return If(InputForm Is Nothing, Nothing, InputForm.uclBaseFunction)
+            End Get
+        End Property
 
     End Class
 
@@ -111,6 +187,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Protected Friend WithEvents uclBaseFunction As JalnorexFunctionControl
         Protected Friend WithEvents pnlBaseTree As JalnorexPanel
         Protected Friend WithEvents pnlBaseFixedArea As JalnorexPanel
+        Protected Friend WithEvents pnlBaseApp As JalnorexPanel
         Protected Friend WithEvents treBase As JalnorexTree
         Protected Friend WithEvents chkBaseMoveItem As JalnorexCheckEditor
         Protected Friend WithEvents JalnorexGroupBox1 As JalnorexGroupBox
@@ -125,6 +202,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             uclBaseFunction = New JalnorexFunctionControl() With {.Name = "uclBaseFunction", .Dock = DockStyle.Bottom}
             pnlBaseTree = New JalnorexPanel() With {.Name = "pnlBaseTree", .Dock = DockStyle.Left, .Width = 240}
             pnlBaseFixedArea = New JalnorexPanel() With {.Name = "pnlBaseFixedArea", .Dock = DockStyle.Fill}
+            pnlBaseApp = New JalnorexPanel() With {.Name = "pnlBaseApp", .Dock = DockStyle.Fill}
+            pnlBaseFixedArea.Controls.Add(pnlBaseApp)
             treBase = New JalnorexTree() With {.Name = "treBase", .Dock = DockStyle.Fill, .HideSelection = False}
             chkBaseMoveItem = New JalnorexCheckEditor() With {.Name = "chkBaseMoveItem", .Dock = DockStyle.Bottom, .Text = "確認で次の項目へ移動", .Checked = True}
             JalnorexGroupBox1 = New JalnorexGroupBox() With {.Name = "JalnorexGroupBox1"}
@@ -136,6 +215,35 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Me.Controls.Add(uclBaseFunction)
             Me.Controls.Add(uclBaseHeader)
             Me.ClientSize = New Size(1016, 696)
+            ' 画面のファンクションキーを表示中のページへも通知します
+            AddHandler Me.F1KeyDown, Sub() ForwardFunctionKey(1, False)
+            AddHandler Me.F2KeyDown, Sub() ForwardFunctionKey(2, False)
+            AddHandler Me.F3KeyDown, Sub() ForwardFunctionKey(3, False)
+            AddHandler Me.F4KeyDown, Sub() ForwardFunctionKey(4, False)
+            AddHandler Me.F5KeyDown, Sub() ForwardFunctionKey(5, False)
+            AddHandler Me.F6KeyDown, Sub() ForwardFunctionKey(6, False)
+            AddHandler Me.F7KeyDown, Sub() ForwardFunctionKey(7, False)
+            AddHandler Me.F8KeyDown, Sub() ForwardFunctionKey(8, False)
+            AddHandler Me.F9KeyDown, Sub() ForwardFunctionKey(9, False)
+            AddHandler Me.F10KeyDown, Sub() ForwardFunctionKey(10, False)
+            AddHandler Me.F11KeyDown, Sub() ForwardFunctionKey(11, False)
+            AddHandler Me.F12KeyDown, Sub() ForwardFunctionKey(12, False)
+            AddHandler Me.SF1KeyDown, Sub() ForwardFunctionKey(1, True)
+            AddHandler Me.SF2KeyDown, Sub() ForwardFunctionKey(2, True)
+            AddHandler Me.SF3KeyDown, Sub() ForwardFunctionKey(3, True)
+            AddHandler Me.SF4KeyDown, Sub() ForwardFunctionKey(4, True)
+            AddHandler Me.SF5KeyDown, Sub() ForwardFunctionKey(5, True)
+            AddHandler Me.SF6KeyDown, Sub() ForwardFunctionKey(6, True)
+            AddHandler Me.SF7KeyDown, Sub() ForwardFunctionKey(7, True)
+            AddHandler Me.SF8KeyDown, Sub() ForwardFunctionKey(8, True)
+            AddHandler Me.SF9KeyDown, Sub() ForwardFunctionKey(9, True)
+            AddHandler Me.SF10KeyDown, Sub() ForwardFunctionKey(10, True)
+            AddHandler Me.SF11KeyDown, Sub() ForwardFunctionKey(11, True)
+            AddHandler Me.SF12KeyDown, Sub() ForwardFunctionKey(12, True)
+        End Sub
+
+        Private Sub ForwardFunctionKey(ByVal number As Integer, ByVal shift As Boolean)
+            If m_CurrentPage IsNot Nothing Then m_CurrentPage.RaiseFunctionKey(number, shift)
         End Sub
 
         ''' <summary>ツリーに節を追加します</summary>
@@ -148,7 +256,11 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                               ByVal style As NodeStyle, ByVal checkState As CheckState, ByVal parentKey As String, ByVal enabled As Boolean)
             Dim node As New UltraTreeNode(key, text)
             node.Override.NodeStyle = style
-            If style = NodeStyle.CheckBox Then node.CheckedState = checkState
+            If style = NodeStyle.CheckBox Then
+                ' Windows Forms のツリーはチェックボックスをツリー全体で表示します
+                treBase.CheckBoxes = True
+                node.CheckedState = checkState
+            End If
             If Not enabled Then node.ForeColor = SystemColors.GrayText
             Dim parent As TreeNode = If(String.IsNullOrEmpty(parentKey), Nothing, treBase.GetNodeByKey(parentKey))
             If parent Is Nothing Then treBase.Nodes.Add(node) Else parent.Nodes.Add(node)
@@ -166,7 +278,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                 page.Visible = False
                 page.Dock = DockStyle.Fill
                 m_Pages(kv.Key) = page
-                pnlBaseFixedArea.Controls.Add(page)
+                pnlBaseApp.Controls.Add(page)
             Next
         End Sub
 
@@ -205,6 +317,22 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                 Return IsLastPage
             End Get
         End Property
+
+        ''' <summary>キーの節を選び、そのページを表示します(キーの節がなければ何もしません)</summary>
+        Protected Sub treeActiveControl(ByVal key As String)
+            Dim node As TreeNode = treBase.GetNodeByKey(key)
+            If node IsNot Nothing Then treBase.SelectedNode = node
+        End Sub
+
+        ''' <summary>ツリーのチェック状態を保つか(設定値として保持します)</summary>
+        Public Property KeepCheckState As Boolean
+
+        ''' <summary>前のページの節を選びます</summary>
+        Public Sub MovePrevious()
+            Dim nodes As List(Of TreeNode) = PageNodes()
+            Dim i As Integer = nodes.IndexOf(treBase.SelectedNode)
+            If i > 0 Then treBase.SelectedNode = nodes(i - 1)
+        End Sub
 
         ''' <summary>次のページの節を選びます</summary>
         Public Sub MoveNext()

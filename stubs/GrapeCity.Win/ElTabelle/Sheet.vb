@@ -18,6 +18,7 @@ Namespace GrapeCity.Win.ElTabelle
         Private m_LastRow As Integer = -1
         Private m_LastColumn As Integer = -1
         Private m_Moving As Boolean
+        Private m_Laying As Boolean
 
         Protected Sub New()
             MyBase.New()
@@ -52,7 +53,18 @@ Namespace GrapeCity.Win.ElTabelle
         <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
         Public ReadOnly Property Rows As LineCollection(Of Row)
 
+        Private m_Data As SheetData
+        ''' <summary>The grid's data: indexed by (column, row) it gives the sheet's cells</summary>
         Public Property Data As SheetData
+            Get
+                If m_Data Is Nothing Then m_Data = New SheetData()
+                m_Data.Owner = TryCast(Me, Sheet)
+                Return m_Data
+            End Get
+            Set(value As SheetData)
+                m_Data = value
+            End Set
+        End Property
         Public Property EditType As EditType
         Public Property SelectableArea As SelectableArea
         Public Property SelectionType As SelectionType
@@ -75,6 +87,8 @@ Namespace GrapeCity.Win.ElTabelle
         Public Property FreezeColumns As Integer
         Public Property VScrollCount As Integer = 1
         Public Property AllowIteration As Boolean
+        ''' <summary>Whether Tab moves between cells (False: Tab leaves the grid)</summary>
+        Public Shadows Property ProcessTabKey As Boolean = True
 
         Public Property ScrollBars As ScrollBars
             Get
@@ -173,6 +187,38 @@ Namespace GrapeCity.Win.ElTabelle
             RefreshView()
         End Sub
 
+        ''' <summary>Moves the cells of view rows from fromRow on down by count rows</summary>
+        Protected Sub InsertViewRows(ByVal fromRow As Integer, ByVal count As Integer)
+            Dim moved As New Dictionary(Of Long, Cell)()
+            For Each kv As KeyValuePair(Of Long, Cell) In m_Cells
+                Dim c As Cell = kv.Value
+                If c.GridRow >= fromRow Then c.GridRow += count
+                moved(Key(c.GridRow, c.GridColumn)) = c
+            Next
+            m_Cells.Clear()
+            For Each kv As KeyValuePair(Of Long, Cell) In moved
+                m_Cells(kv.Key) = kv.Value
+            Next
+        End Sub
+
+        ''' <summary>Removes the cells of view columns fromColumn..fromColumn+count-1 and moves the columns right of them left</summary>
+        Protected Sub ShiftColumns(ByVal fromColumn As Integer, ByVal count As Integer)
+            Dim moved As New Dictionary(Of Long, Cell)()
+            For Each kv As KeyValuePair(Of Long, Cell) In m_Cells
+                Dim c As Cell = kv.Value
+                If c.GridColumn < fromColumn Then
+                    moved(kv.Key) = c
+                ElseIf c.GridColumn >= fromColumn + count Then
+                    c.GridColumn -= count
+                    moved(Key(c.GridRow, c.GridColumn)) = c
+                End If
+            Next
+            m_Cells.Clear()
+            For Each kv As KeyValuePair(Of Long, Cell) In moved
+                m_Cells(kv.Key) = kv.Value
+            Next
+        End Sub
+
         ''' <summary>Removes the cells of view rows from..to and moves the rows below up by count</summary>
         Protected Sub ShiftRows(ByVal fromRow As Integer, ByVal count As Integer)
             Dim moved As New Dictionary(Of Long, Cell)()
@@ -203,14 +249,26 @@ Namespace GrapeCity.Win.ElTabelle
         ''' <summary>Sizes the view to the grid's rows and columns</summary>
         Friend Sub ApplyLayout()
             If m_Initializing OrElse Not m_Redraw Then Return
+            m_Laying = True
+            Try
+                LayoutView()
+            Finally
+                m_Laying = False
+            End Try
+        End Sub
+
+        Private Sub LayoutView()
             Dim cols As Integer = Math.Max(0, GridColumnCount())
             Dim rws As Integer = Math.Max(0, GridRowCount())
+            ' rows without columns show nothing; and Mono's DataGridView (with AllowUserToAddRows off)
+            ' throws ArgumentOutOfRangeException when RowCount is set while it has no column
+            If cols = 0 Then rws = 0
             If View.ColumnCount <> cols Then View.ColumnCount = cols
             If View.RowCount <> rws Then View.RowCount = rws
             For i As Integer = 0 To cols - 1
                 Dim col As Column = Columns.Find(i)
                 If col IsNot Nothing Then
-                    View.Columns(i).Width = Math.Max(2, col.Width)
+                    View.Columns(i).Width = Math.Max(View.Columns(i).MinimumWidth, col.Width)
                     View.Columns(i).Visible = Not col.Hidden AndAlso col.Width > 0
                 End If
                 View.Columns(i).SortMode = DataGridViewColumnSortMode.NotSortable
@@ -218,7 +276,7 @@ Namespace GrapeCity.Win.ElTabelle
             Next
             For i As Integer = 0 To rws - 1
                 Dim r As Row = Rows.Find(i)
-                If r IsNot Nothing AndAlso View.Rows(i).Height <> Math.Max(2, r.Height) Then View.Rows(i).Height = Math.Max(2, r.Height)
+                If r IsNot Nothing AndAlso View.Rows(i).Height <> Math.Max(View.Rows(i).MinimumHeight, r.Height) Then View.Rows(i).Height = Math.Max(View.Rows(i).MinimumHeight, r.Height)
                 If r IsNot Nothing AndAlso View.Rows(i).Visible = r.Hidden Then
                     If View.CurrentCell IsNot Nothing AndAlso View.CurrentCell.RowIndex = i Then View.CurrentCell = Nothing
                     View.Rows(i).Visible = Not r.Hidden
@@ -277,7 +335,12 @@ Namespace GrapeCity.Win.ElTabelle
             If c IsNot Nothing AndAlso Not c.BackColor.IsEmpty Then back = c.BackColor
             If col IsNot Nothing AndAlso Not col.ForeColor.IsEmpty Then fore = col.ForeColor
             If c IsNot Nothing AndAlso Not c.ForeColor.IsEmpty Then fore = c.ForeColor
-            If c IsNot Nothing AndAlso Not c.Enabled AndAlso Not DisabledForeColor.IsEmpty Then fore = DisabledForeColor
+            If c IsNot Nothing AndAlso Not c.Enabled Then
+                Dim df As Color = If(Not c.DisabledForeColor.IsEmpty, c.DisabledForeColor, If(col IsNot Nothing AndAlso Not col.DisabledForeColor.IsEmpty, col.DisabledForeColor, DisabledForeColor))
+                Dim db As Color = If(Not c.DisabledBackColor.IsEmpty, c.DisabledBackColor, If(col IsNot Nothing AndAlso Not col.DisabledBackColor.IsEmpty, col.DisabledBackColor, DisabledBackColor))
+                If Not df.IsEmpty Then fore = df
+                If Not db.IsEmpty Then back = db
+            End If
             If Not back.IsEmpty AndAlso back.A = 255 Then e.CellStyle.BackColor = back
             If Not fore.IsEmpty Then e.CellStyle.ForeColor = fore
             Dim align As AlignHorizontal = If(c IsNot Nothing, c.AlignHorizontal, If(col IsNot Nothing, col.AlignHorizontal, AlignHorizontal.General))
@@ -372,9 +435,38 @@ Namespace GrapeCity.Win.ElTabelle
         Private Sub View_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs) Handles View.EditingControlShowing
             Dim c As Cell = FindCell(View.CurrentCell.RowIndex, View.CurrentCell.ColumnIndex)
             If c IsNot Nothing AndAlso c.ImeMode <> ImeMode.NoControl Then e.Control.ImeMode = c.ImeMode
+            Dim te As Editors.TextEditor = TryCast(If(c IsNot Nothing AndAlso c.Editor IsNot Nothing, c.Editor, DefaultEditor(View.CurrentCell.RowIndex, View.CurrentCell.ColumnIndex)), Editors.TextEditor)
+            If te IsNot Nothing Then te.EditingControl = TryCast(e.Control, TextBoxBase)
         End Sub
 
         Protected Overridable Sub OnGridCellClick(ByVal row As Integer, ByVal column As Integer, ByVal doubleClick As Boolean)
+        End Sub
+        ''' <summary>The user dragged a column to a new width</summary>
+        Protected Overridable Sub OnUserColumnResized(ByVal column As Integer, ByVal width As Integer)
+        End Sub
+        ''' <summary>A row of the view got a new height</summary>
+        Protected Overridable Sub OnRowResized(ByVal row As Integer, ByVal height As Integer)
+        End Sub
+
+        Private Sub View_ColumnWidthChanged(sender As Object, e As DataGridViewColumnEventArgs) Handles View.ColumnWidthChanged
+            If m_Laying Then Return
+            Dim col As Column = Columns(e.Column.Index)
+            If col.Width <> e.Column.Width Then col.Width = e.Column.Width
+            OnUserColumnResized(e.Column.Index, e.Column.Width)
+        End Sub
+
+        Private m_InRowResized As Boolean
+
+        ''' <summary>A row's height changed (by the user or by the caller's layout)</summary>
+        Private Sub View_RowHeightChanged(sender As Object, e As DataGridViewRowEventArgs) Handles View.RowHeightChanged
+            If m_InRowResized Then Return
+            m_InRowResized = True
+            Try
+                Dim r As Row = Rows.Find(e.Row.Index)
+                OnRowResized(e.Row.Index, If(r IsNot Nothing, r.Height, e.Row.Height))
+            Finally
+                m_InRowResized = False
+            End Try
         End Sub
         ''' <summary>Called before the current cell leaves; returns False when the caller cancelled</summary>
         Protected Overridable Function OnGridLeaveCell(ByVal row As Integer, ByVal column As Integer, ByVal newRow As Integer, ByVal newColumn As Integer) As Boolean
@@ -520,6 +612,7 @@ Namespace GrapeCity.Win.ElTabelle
         Public Event LeaveEdit(ByVal sender As Object, ByVal e As LeaveEditEventArgs)
         Public Event ValueChanged(ByVal sender As Object, ByVal e As ValueChangedEventArgs)
         Public Event EnterEdit(ByVal sender As Object, ByVal e As EnterEditEventArgs)
+        Public Event EnteringCell(ByVal sender As Object, ByVal e As EnteringCellEventArgs)
 
         Private m_MaxRows As Integer = 1
         Private m_MaxColumns As Integer = 1
@@ -574,6 +667,68 @@ Namespace GrapeCity.Win.ElTabelle
                 Return Me(column, row)
             End Get
         End Property
+
+        ''' <summary>Cell at (column, row); same as Item</summary>
+        Public ReadOnly Property Values(ByVal column As Integer, ByVal row As Integer) As Cell
+            Get
+                Return Me(column, row)
+            End Get
+        End Property
+
+        ''' <summary>Cell at (column, row); same as Item</summary>
+        Public ReadOnly Property Cell(ByVal column As Integer, ByVal row As Integer) As Cell
+            Get
+                Return Me(column, row)
+            End Get
+        End Property
+
+        ''' <summary>Sets the border of every cell of a range</summary>
+        Public Sub SetBorder(ByVal range As Range, ByVal line As BorderLine, ByVal borders As Borders)
+            For r As Integer = Math.Max(0, range.TopRow) To Math.Min(range.BottomRow, m_MaxRows - 1)
+                For c As Integer = Math.Max(0, range.LeftColumn) To Math.Min(range.RightColumn, m_MaxColumns - 1)
+                    GetCell(r, c).SetBorder(line, borders)
+                Next
+            Next
+            RefreshView()
+        End Sub
+
+        ''' <summary>IME mode of every cell (sets each existing cell and the columns)</summary>
+        Public WriteOnly Property CellImeMode As ImeMode
+            Set(value As ImeMode)
+                For c As Integer = 0 To m_MaxColumns - 1
+                    Columns(c).ImeMode = value
+                    For r As Integer = 0 To m_MaxRows - 1
+                        GetCell(r, c).ImeMode = value
+                    Next
+                Next
+            End Set
+        End Property
+
+        ''' <summary>Whether every cell can be made current (sets each cell)</summary>
+        Public WriteOnly Property CellCanActivate As Boolean
+            Set(value As Boolean)
+                For c As Integer = 0 To m_MaxColumns - 1
+                    For r As Integer = 0 To m_MaxRows - 1
+                        GetCell(r, c).CanActivate = value
+                    Next
+                Next
+            End Set
+        End Property
+
+        ''' <summary>Whether locked cells are protected from editing (same as Protect)</summary>
+        Public Property CellLock As Boolean
+            Get
+                Return Protect
+            End Get
+            Set(value As Boolean)
+                Protect = value
+            End Set
+        End Property
+
+        ''' <summary>Takes a range out of the merged ranges</summary>
+        Public Sub UnMerge(ByVal range As Range)
+            m_MergedRanges.RemoveAll(Function(m) m.LeftColumn = range.LeftColumn AndAlso m.TopRow = range.TopRow AndAlso m.RightColumn = range.RightColumn AndAlso m.BottomRow = range.BottomRow)
+        End Sub
 
         Private ReadOnly m_MergedRanges As New List(Of Range)()
 
@@ -649,6 +804,75 @@ Namespace GrapeCity.Win.ElTabelle
             Return CellRectangle(position.Row, position.Column)
         End Function
 
+        ''' <summary>Scrolls so that the cell is at the top left</summary>
+        Public Sub ScrollTopLeft(ByVal position As Position)
+            TopLeft = position
+        End Sub
+
+        ''' <summary>Rectangle covering a range of cells, in the grid's coordinates</summary>
+        Public Function RangeToRectangle(ByVal range As Range) As Rectangle
+            Dim a As Rectangle = CellRectangle(range.TopRow, range.LeftColumn)
+            Dim b As Rectangle = CellRectangle(range.BottomRow, range.RightColumn)
+            If a.IsEmpty Then Return b
+            If b.IsEmpty Then Return a
+            Return Rectangle.Union(a, b)
+        End Function
+
+        Private m_DataSource As Object
+        Private m_DataMember As String = ""
+
+        Public Property DataBindingMode As DataBindingMode
+
+        ''' <summary>Rows shown from a DataTable, DataView or DataSet (with DataMember): one row per record,
+        ''' each column showing the record's field named by the column's DataField</summary>
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public Property DataSource As Object
+            Get
+                Return m_DataSource
+            End Get
+            Set(value As Object)
+                m_DataSource = value
+                FillFromSource()
+            End Set
+        End Property
+
+        Public Property DataMember As String
+            Get
+                Return m_DataMember
+            End Get
+            Set(value As String)
+                m_DataMember = If(value, "")
+                FillFromSource()
+            End Set
+        End Property
+
+        Private Sub FillFromSource()
+            Dim view As System.Data.DataView = Nothing
+            If TypeOf m_DataSource Is System.Data.DataView Then
+                view = DirectCast(m_DataSource, System.Data.DataView)
+            ElseIf TypeOf m_DataSource Is System.Data.DataTable Then
+                view = DirectCast(m_DataSource, System.Data.DataTable).DefaultView
+            ElseIf TypeOf m_DataSource Is System.Data.DataSet Then
+                Dim ds As System.Data.DataSet = DirectCast(m_DataSource, System.Data.DataSet)
+                If m_DataMember <> "" AndAlso ds.Tables.Contains(m_DataMember) Then
+                    view = ds.Tables(m_DataMember).DefaultView
+                ElseIf ds.Tables.Count > 0 AndAlso m_DataMember = "" Then
+                    view = ds.Tables(0).DefaultView
+                End If
+            End If
+            If view Is Nothing Then Return
+            MaxRows = view.Count
+            For c As Integer = 0 To m_MaxColumns - 1
+                Dim col As Column = Columns.Find(c)
+                If col Is Nothing OrElse String.IsNullOrEmpty(col.DataField) OrElse Not view.Table.Columns.Contains(col.DataField) Then Continue For
+                For r As Integer = 0 To view.Count - 1
+                    Dim v As Object = view(r)(col.DataField)
+                    GetCell(r, c).Value = If(IsDBNull(v), Nothing, v)
+                Next
+            Next
+            RefreshView()
+        End Sub
+
         Public Function HitTest(ByVal p As Point, ByRef range As Range) As SheetArea
             Dim r As Integer, c As Integer
             Dim area As SheetArea = HitCell(p, r, c)
@@ -678,6 +902,11 @@ Namespace GrapeCity.Win.ElTabelle
         ''' <summary>Removes every value and style</summary>
         Public Sub Clear()
             ClearCells()
+        End Sub
+
+        ''' <summary>Clears the values of the range's cells</summary>
+        Public Sub Clear(ByVal range As Range)
+            Clear(range, DataTransferMode.Data)
         End Sub
 
         ''' <summary>Clears the values of the range's cells; with All also their attributes</summary>
@@ -729,6 +958,22 @@ Namespace GrapeCity.Win.ElTabelle
             MaxRows = m_MaxRows - 1
         End Sub
 
+        ''' <summary>Inserts count empty rows before a row; MaxRows grows by count.
+        ''' (Every caller passes False for the flag; the stand-in reads nothing from it.)</summary>
+        Public Sub InsertRow(ByVal row As Integer, ByVal count As Integer, ByVal flag As Boolean)
+            If count <= 0 OrElse row < 0 Then Return
+            InsertViewRows(row, count)
+            MaxRows = m_MaxRows + count
+        End Sub
+
+        ''' <summary>Removes count columns from a column on: the columns right of them move left and MaxColumns drops</summary>
+        Public Sub RemoveColumn(ByVal column As Integer, ByVal count As Integer)
+            If column < 0 OrElse column >= m_MaxColumns OrElse count <= 0 Then Return
+            count = Math.Min(count, m_MaxColumns - column)
+            ShiftColumns(column, count)
+            MaxColumns = m_MaxColumns - count
+        End Sub
+
         ''' <summary>The selected blocks (each selected cell as a block; the active cell if none)</summary>
         Public Function GetBlocks(ByVal type As BlocksType) As Range()
             Dim blocks As Range() = GetSelectionRanges()
@@ -747,7 +992,18 @@ Namespace GrapeCity.Win.ElTabelle
         Protected Overrides Function OnGridLeaveCell(row As Integer, column As Integer, newRow As Integer, newColumn As Integer) As Boolean
             Dim e As New LeaveCellEventArgs(New Position(column, row), New Position(newColumn, newRow), MoveStatus.OnChanged)
             RaiseEvent LeaveCell(Me, e)
-            Return Not e.Cancel
+            If e.Cancel Then Return False
+            Dim target As New Position(newColumn, newRow)
+            Dim en As New EnteringCellEventArgs(target)
+            RaiseEvent EnteringCell(Me, en)
+            If en.Cancel Then Return False
+            If en.NewPosition.Column <> target.Column OrElse en.NewPosition.Row <> target.Row Then
+                ' a handler chose another cell: go there once this move has been refused
+                Dim redirect As Position = en.NewPosition
+                If Me.IsHandleCreated Then Me.BeginInvoke(New Action(Sub() ActivePosition = redirect)) Else ActivePosition = redirect
+                Return False
+            End If
+            Return True
         End Function
 
         Protected Overrides Sub OnGridEnteredCell(row As Integer, column As Integer)
@@ -755,6 +1011,7 @@ Namespace GrapeCity.Win.ElTabelle
         End Sub
 
         Protected Overrides Sub OnCellEdited(row As Integer, column As Integer)
+            Rows(row).Modified = True
             RaiseEvent CellNotify(Me, New CellNotifyEventArgs(New Position(column, row), CellNotifyEvents.DataValueChanged))
             RaiseEvent ValueChanged(Me, New ValueChangedEventArgs() With {.Position = New Position(column, row)})
         End Sub
@@ -802,9 +1059,33 @@ Namespace GrapeCity.Win.ElTabelle
             End Set
         End Property
 
+        Private ReadOnly m_RowHeights As New Dictionary(Of Integer, Integer)()
+        Friend ReadOnly ColumnWidths As New Dictionary(Of Integer, Integer)()
+
         Public Function GetRowHeight(ByVal row As Integer) As Integer
+            Dim h As Integer
+            If m_RowHeights.TryGetValue(row, h) Then Return h
             Return RowHeight
         End Function
+
+        ''' <summary>Sets the height of one row of the template</summary>
+        Public Sub SetRowHeight(ByVal row As Integer, ByVal height As Integer)
+            m_RowHeights(row) = height
+        End Sub
+
+        ''' <summary>Sets the width of one column of the template (applied to the grid with the template)</summary>
+        Public Sub SetColumnWidth(ByVal column As Integer, ByVal width As Integer)
+            ColumnWidths(column) = width
+        End Sub
+
+        ''' <summary>Sets the border line of the template cells of a range</summary>
+        Public Sub SetBorder(ByVal range As TRange, ByVal line As BorderLine, ByVal borders As Borders)
+            For r As Integer = range.TopRow To range.BottomRow
+                For c As Integer = range.LeftColumn To range.RightColumn
+                    Me(c, r).SetBorder(line, borders)
+                Next
+            Next
+        End Sub
 
         Private ReadOnly m_Merged As New List(Of TRange)()
 
@@ -1022,6 +1303,10 @@ Namespace GrapeCity.Win.ElTabelle
         Public Event LeaveEdit(ByVal sender As Object, ByVal e As MLeaveEditEventArgs)
         Public Event CellNotify(ByVal sender As Object, ByVal e As MCellNotifyEventArgs)
         Public Event ResultString(ByVal sender As Object, ByVal e As ResultStringEventArgs)
+        Public Event EnterEdit(ByVal sender As Object, ByVal e As MEnterEditEventArgs)
+        Public Event CellValueChanged(ByVal sender As Object, ByVal e As MCellValueChangedEventArgs)
+        Public Event RowHeightChanged(ByVal sender As Object, ByVal e As MRowResizedEventArgs)
+        Public Event ColumnWidthChanged(ByVal sender As Object, ByVal e As ResizedEventArgs)
 
         Private m_Template As New Template()
         Private m_MaxMRows As Integer
@@ -1061,6 +1346,43 @@ Namespace GrapeCity.Win.ElTabelle
                 Return RowsPerMRow
             End Get
         End Property
+
+        ''' <summary>Whether locked cells are protected from editing</summary>
+        Public Property Protect As Boolean
+
+        ''' <summary>Copies the values of a block of records' cells to the block starting at the destination</summary>
+        Public Sub Copy(ByVal source As MRange, ByVal destination As MPosition)
+            Dim values As New List(Of Tuple(Of Integer, Integer, Integer, Object))()
+            For m As Integer = source.TopMRow To source.BottomMRow
+                For r As Integer = source.TopRow To source.BottomRow
+                    For c As Integer = source.LeftColumn To source.RightColumn
+                        Dim cell As Cell = FindCell(ViewRow(m, r), c)
+                        values.Add(Tuple.Create(m - source.TopMRow, r - source.TopRow, c - source.LeftColumn, If(cell Is Nothing, Nothing, cell.Value)))
+                    Next
+                Next
+            Next
+            For Each v As Tuple(Of Integer, Integer, Integer, Object) In values
+                Dim m As Integer = destination.MRow + v.Item1
+                If m >= m_MaxMRows Then Continue For
+                Item(m, destination.Column + v.Item3, destination.Row + v.Item2).Value = v.Item4
+            Next
+            RefreshView()
+        End Sub
+
+        ''' <summary>Removes a record: the records below move up and MaxMRows drops by one.
+        ''' (The flag the callers pass is not read by the stand-in.)</summary>
+        Public Sub RemoveMRow(ByVal mRow As Integer, Optional ByVal flag As Boolean = False)
+            If mRow < 0 OrElse mRow >= m_MaxMRows Then Return
+            ShiftRows(mRow * RowsPerMRow, RowsPerMRow)
+            m_MaxMRows -= 1
+            ApplyLayout()
+            RefreshView()
+        End Sub
+
+        ''' <summary>Takes the template written to a stream by TemplateFileProcessor.Save</summary>
+        Public Sub LoadTemplate(ByVal stream As System.IO.Stream)
+            Template = TemplateFileProcessor.Load(stream)
+        End Sub
 
         ''' <summary>One record of the grid</summary>
         Public Function GetMRow(ByVal mRow As Integer) As MRow
@@ -1105,6 +1427,10 @@ Namespace GrapeCity.Win.ElTabelle
                 m_Template = If(value, New Template())
                 For Each kv As KeyValuePair(Of Integer, Integer) In m_Template.ColumnWidths
                     Columns(kv.Key).Width = kv.Value
+                Next
+                For Each kv As KeyValuePair(Of Integer, Integer) In m_Template.Cells.ColumnWidths
+                    Columns(kv.Key).Width = kv.Value
+                    Columns(kv.Key).Hidden = (kv.Value <= 0)
                 Next
                 ApplyLayout()
             End Set
@@ -1333,6 +1659,21 @@ Namespace GrapeCity.Win.ElTabelle
 
         Protected Overrides Sub OnCellEdited(row As Integer, column As Integer)
             RaiseEvent CellNotify(Me, New MCellNotifyEventArgs(ToMPosition(row, column), CellNotifyEvents.DataValueChanged))
+            RaiseEvent CellValueChanged(Me, New MCellValueChangedEventArgs(ToMPosition(row, column)))
+        End Sub
+
+        Protected Overrides Function OnEditBeginning(row As Integer, column As Integer) As Boolean
+            Dim e As New MEnterEditEventArgs(ToMPosition(row, column))
+            RaiseEvent EnterEdit(Me, e)
+            Return Not e.Cancel
+        End Function
+
+        Protected Overrides Sub OnUserColumnResized(column As Integer, width As Integer)
+            RaiseEvent ColumnWidthChanged(Me, New ResizedEventArgs(column, width))
+        End Sub
+
+        Protected Overrides Sub OnRowResized(row As Integer, height As Integer)
+            RaiseEvent RowHeightChanged(Me, New MRowResizedEventArgs(ToMPosition(row, 0), height))
         End Sub
 
         Protected Overrides Sub OnEditEnded(row As Integer, column As Integer)
@@ -1367,6 +1708,32 @@ Namespace GrapeCity.Win.ElTabelle
 
     End Class
 
+    ''' <summary>
+    ''' Writes a template to a stream and reads it back. The stand-in keeps a copy of the template in
+    ''' memory and writes only its key to the stream, so a stream is read back in the same program run.
+    ''' </summary>
+    Public NotInheritable Class TemplateFileProcessor
+        Private Shared ReadOnly Saved As New Dictionary(Of Guid, Template)()
+        Private Sub New()
+        End Sub
+        Public Shared Sub Save(ByVal stream As System.IO.Stream, ByVal template As Template)
+            Dim key As Guid = Guid.NewGuid()
+            SyncLock Saved
+                Saved(key) = DirectCast(template.Clone(), Template)
+            End SyncLock
+            Dim bytes As Byte() = key.ToByteArray()
+            stream.Write(bytes, 0, bytes.Length)
+        End Sub
+        Friend Shared Function Load(ByVal stream As System.IO.Stream) As Template
+            If stream.CanSeek Then stream.Position = 0
+            Dim bytes(15) As Byte
+            If stream.Read(bytes, 0, 16) <> 16 Then Throw New System.IO.InvalidDataException("not a template stream")
+            SyncLock Saved
+                Return DirectCast(Saved(New Guid(bytes)).Clone(), Template)
+            End SyncLock
+        End Function
+    End Class
+
     ''' <summary>Keys registered on a grid, each with the columns it applies to.</summary>
     Public Class ShortcutKeys
         Private ReadOnly m_Keys As New Dictionary(Of Keys, Integer())()
@@ -1396,7 +1763,49 @@ Namespace GrapeCity.Win.ElTabelle
         Public Property ScrollBars As ScrollBars
         Public Property ScrollBarStyle As ScrollBarStyle
         Public Property TabStyle As TabStyle
+        Public Property ScrollOnThumbTrack As ScrollOnThumbTrack
         Private m_Redraw As Boolean = True
+        Private m_ActiveSheet As Sheet
+
+        ''' <summary>The sheets placed on the book</summary>
+        <Browsable(False)>
+        Public ReadOnly Property Sheets As List(Of Sheet)
+            Get
+                Return Me.Controls.OfType(Of Sheet)().ToList()
+            End Get
+        End Property
+
+        ''' <summary>The sheet shown (the first one placed, until another is set); the others are hidden</summary>
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public Property ActiveSheet As Sheet
+            Get
+                If m_ActiveSheet Is Nothing OrElse m_ActiveSheet.Parent IsNot Me Then m_ActiveSheet = Sheets.FirstOrDefault()
+                Return m_ActiveSheet
+            End Get
+            Set(value As Sheet)
+                m_ActiveSheet = value
+                ShowActiveSheet()
+            End Set
+        End Property
+
+        Private Sub ShowActiveSheet()
+            Dim active As Sheet = ActiveSheet
+            For Each s As Sheet In Sheets
+                s.Visible = (s Is active)
+            Next
+            If active IsNot Nothing Then active.BringToFront()
+        End Sub
+
+        Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
+            MyBase.OnControlAdded(e)
+            If TypeOf e.Control Is Sheet AndAlso Sheets.Count > 1 Then
+                ' a book of several sheets shows one at a time, each filling the book
+                For Each s As Sheet In Sheets
+                    s.Dock = DockStyle.Fill
+                Next
+                ShowActiveSheet()
+            End If
+        End Sub
         ''' <summary>Whether the book's sheets paint changes at once</summary>
         Public Property Redraw As Boolean
             Get

@@ -19,6 +19,21 @@ Namespace GrapeCity.Win.Input
         PreviousControl
         CharInput
         CommitExit
+        Arrow = 1000
+        AutomaticAdvance = 1001
+        CancelEdit = 1002
+        EnterKey = [Enter]
+        Escape = 1003
+        F2 = 1004
+        PageDown = 1005
+        Pg_Up = 1006
+        PrevControl = PreviousControl
+        Previous = PreviousControl
+        ReturnButton = [Enter]
+        RightArrow = Right
+        Shift = 1007
+        Shift_Tab = ShiftTab
+        UpArrow = Up
     End Enum
 
     Public Enum KeyActions
@@ -58,6 +73,108 @@ Namespace GrapeCity.Win.Input
         Backward
         GoNextControl
         GoPreviousControl
+        Action1 = 1000
+        Action2 = 1001
+        [Add] = Calculate
+        AdvanceNextField = NextControl
+        AdvancePreviousField = PreviousControl
+        BackTab = PreviousControl
+        BackwardCaretMovement = 1002
+        CalculationStart = Calculate
+        Calculator = Calculate
+        Cancel = 1003
+        Confirm = NextControl
+        ControlSpecific = 1004
+        CtrlAdd = Calculate
+        CtrlDivide = Calculate
+        CtrlMultiply = Calculate
+        CtrlSubtract = Calculate
+        CurrencySignTextEditBottomDepositSlipWithoutDate = 1005
+        CurrencySignTextEditTopDepositSlipWithoutDate = 1006
+        DisplayPullDown = 1007
+        Divide = Calculate
+        DoNothing = [None]
+        Down = NextControl
+        DownControl = NextControl
+        DropUp = 1008
+        [Enter] = NextControl
+        EnterAction = NextControl
+        EnterNextControl = NextControl
+        EnterPreviousControl = PreviousControl
+        [Exit] = 1009
+        FocusMoveNext = NextControl
+        FocusMovePrevious = PreviousControl
+        FocusNext = NextControl
+        FocusPrevious = PreviousControl
+        ForwardMove = NextControl
+        GoDown = NextControl
+        GoUp = PreviousControl
+        IncrementToMaxValue = 1010
+        ModifySync = 1011
+        MoveNext = NextControl
+        MoveNextControl = NextControl
+        MovePrevious = PreviousControl
+        MovePreviousControl = PreviousControl
+        MoveToKey = 1012
+        MoveToNext = NextControl
+        MoveToNextControl = NextControl
+        MoveToNextField = NextControl
+        MoveToPrevious = PreviousControl
+        MoveToPreviousControl = PreviousControl
+        MoveToPreviousField = PreviousControl
+        Multiply = Calculate
+        NextNoWrap = NextControl
+        NextPrevControl = 1013
+        NextTabStop = NextControl
+        NoAction = [None]
+        NotSet = [None]
+        [Operator] = Calculate
+        PreviousNoWrap = PreviousControl
+        RemoveCurrentNumericPart = 1014
+        [Return] = NextControl
+        ReverseExit = PreviousControl
+        ReverseTabAction = PreviousControl
+        ScrollDown = 1015
+        ScrollUp = 1016
+        SelectNextControl = NextControl
+        SelectPrevControl = PreviousControl
+        ShiftEnter = PreviousControl
+        ShiftTab = PreviousControl
+        Subtract = Calculate
+        [Tab] = NextControl
+        TabAction = NextControl
+        TabBackward = PreviousControl
+        TabNext = NextControl
+        TabPrev = PreviousControl
+        ToBalance = 1017
+        ToCancel = 1018
+        ToSubtotal = 1019
+        ToTotal = 1020
+        TotalSignAdding = 1021
+        TotalSignRemoving = 1022
+        Up = PreviousControl
+        UpControl = PreviousControl
+        UpdateValue = 1023
+        ValidateAndMoveNext = NextControl
+        ValidateAndMovePrevious = PreviousControl
+        ValidateAndMoveToNextControl = NextControl
+        ValidateAndMoveToPrevControl = PreviousControl
+    End Enum
+
+    ''' <summary>修飾キー</summary>
+    <Flags()>
+    Public Enum Modifier
+        None = 0
+        Shift = &H10000
+        Ctrl = &H20000
+        Alt = &H40000
+    End Enum
+
+    ''' <summary>ボタンの種類</summary>
+    Public Enum ButtonStyle
+        [Default] = 0
+        DropDown
+        SpinButtons
     End Enum
 
     Public Enum TargetMember
@@ -65,6 +182,10 @@ Namespace GrapeCity.Win.Input
         Text
         InternalCode
         Description
+        Content = 1000
+        Name = 1001
+        ValueItems = 1002
+        ValueMember = 1003
     End Enum
 
     Public Enum ButtonPosition
@@ -77,6 +198,16 @@ Namespace GrapeCity.Win.Input
         Edit
         Hidden
         Hide
+        [Auto] = 1000
+        ButtonRight = 1001
+        Disabled = 1002
+        JustRight = 1003
+        Rear = 1004
+        RightInside = 1005
+        RightOfText = 1006
+        RightUp = 1007
+        Trailing = 1008
+        TrailingDropDownAlignment = 1009
     End Enum
 
     Public Enum Visibility
@@ -93,6 +224,10 @@ Namespace GrapeCity.Win.Input
         [On]
         Hide
         Focused
+        Editing = ShowOnFocus
+        Hidden = NotShown
+        [None] = NotShown
+        Visible = AlwaysShown
     End Enum
 
     Public Enum AlignHorizontal
@@ -133,6 +268,21 @@ Namespace GrapeCity.Win.Input
         Red
         Blue
         ThreeDimensions
+        Box = 1000
+        Color = 1001
+        Dark = 1002
+        Dot = 1003
+        Hilite = 1004
+        Office = 1005
+        Office11OverlapEdge = 1006
+        Office2007 = 1007
+        Plain = 1008
+        Sink = 1009
+        SinkFocus = 1010
+        [Tab] = 1011
+        ThreeDimension = 1012
+        Update = 1013
+        Xp = 1014
     End Enum
 
     Public Enum ClearAction
@@ -185,6 +335,9 @@ Namespace GrapeCity.Win.Input
     Public Enum ImeSentenceMode
         None = 0
         Normal
+        Disable = 1000
+        [On] = 1001
+        Phrase = 1002
     End Enum
 
     Public Enum AllowSpace
@@ -203,6 +356,9 @@ Namespace GrapeCity.Win.Input
         CodeAndName
         SingleColumn
         DropDownList
+        CheckBoxes = 1000
+        UserView = 1001
+        ValueWithSeparator = 1002
     End Enum
 
     Public Enum TextBoxStyle
@@ -210,6 +366,15 @@ Namespace GrapeCity.Win.Input
         Flat
         Standard
         FlatNoBorder
+        ComboBox = 1000
+        FormattedText = 1001
+        FullEdit = 1002
+        ImageOnly = 1003
+        Label = 1004
+        [None] = 1005
+        Normal = 1006
+        Spring = 1007
+        TextBox = 1008
     End Enum
 
     Public Enum ScrollBarMode
@@ -291,12 +456,23 @@ Namespace GrapeCity.Win.Input
     End Class
 
     ''' <summary>スピンボタンの設定</summary>
+    ''' <summary>スピンで変える桁</summary>
+    Public Enum SpinSteps
+        [Auto] = 0
+        Field
+        Increment
+    End Enum
+
     Public Class Spin
         Public Sub New()
         End Sub
-        Public Sub New(ByVal spinOnKeys As Object, ByVal increment As Decimal, ByVal spinWrap As Boolean, ByVal allowSpin As Boolean,
+        Public Sub New(ByVal steps As SpinSteps, ByVal increment As Object, ByVal spinWrap As Boolean, ByVal allowSpin As Boolean,
                        ByVal position As ButtonPosition, ByVal flat As Boolean, ByVal visible As Visibility, ByVal style As FlatStyle)
-            Me.Increment = increment : Me.Position = position : Me.Visible = visible
+            Me.Increment = CDec(increment) : Me.Position = position : Me.Visible = visible
+        End Sub
+        Public Sub New(ByVal spinOnKeys As Object, ByVal increment As Object, ByVal spinWrap As Boolean, ByVal allowSpin As Boolean,
+                       ByVal position As ButtonPosition, ByVal flat As Boolean, ByVal visible As Visibility, ByVal style As FlatStyle)
+            Me.Increment = CDec(increment) : Me.Position = position : Me.Visible = visible
         End Sub
         Public Property Increment As Decimal = 1
         Public Property Position As ButtonPosition
@@ -368,28 +544,81 @@ Namespace GrapeCity.Win.Input
     End Class
 
     ''' <summary>コンボボックスの項目</summary>
+    ''' <summary>一覧の項目(値を持つ)</summary>
+    Public Class ListItemBase
+        Public Property Value As Object
+    End Class
+
     Public Class ComboItem
+        Inherits ListItem
         Public Sub New()
         End Sub
         Public Sub New(ByVal text As String)
             Me.Content = text
+        End Sub
+        Public Sub New(ByVal indent As Integer, ByVal image As Object, ByVal text As String, ByVal description As Object, ByVal value As Object)
+            Me.Image = image : Me.Content = text : Me.Description = If(description Is Nothing, Nothing, description.ToString())
+            Me.Value = value
         End Sub
         Public Sub New(ByVal indent As Integer, ByVal image As Object, ByVal text As String, ByVal description As Object, ByVal value As Object,
                        ByVal backColor As Color, ByVal enabled As Boolean, ByVal foreColor As Object, ByVal tag As Object, ByVal visible As Boolean)
             Me.Image = image : Me.Content = text : Me.Description = If(description Is Nothing, Nothing, description.ToString())
             Me.Value = value : Me.BackColor = backColor : Me.Enabled = enabled : Me.Tag = tag : Me.Visible = visible
         End Sub
-        Public Property Image As Object
-        Public Property Content As String
-        Public Property Description As String
-        Public Property Value As Object
-        Public Property BackColor As Color
-        Public Property Enabled As Boolean = True
-        Public Property Tag As Object
-        Public Property Visible As Boolean = True
         Public Overrides Function ToString() As String
             Return If(Content, "")
         End Function
+    End Class
+
+    ''' <summary>デザイナーが作るコンボの項目の並び(Items.AddRange に渡します)</summary>
+    Public Class ComboItemCollectionData
+        Private ReadOnly m_Items As ComboItem()
+        Public Sub New(ByVal items As ComboItem())
+            m_Items = If(items, New ComboItem() {})
+        End Sub
+        Public Shared Widening Operator CType(ByVal data As ComboItemCollectionData) As Object()
+            Return If(data Is Nothing, New Object() {}, data.m_Items.Cast(Of Object)().ToArray())
+        End Operator
+    End Class
+
+    ''' <summary>コンボの項目の一覧(Windows Forms のコンボの項目を読みます)</summary>
+    Public Class ListItemCollection
+        Implements IEnumerable
+        Private ReadOnly m_Items As ComboBox.ObjectCollection
+        Public Sub New(ByVal items As ComboBox.ObjectCollection)
+            m_Items = items
+        End Sub
+        Public ReadOnly Property Count As Integer
+            Get
+                Return m_Items.Count
+            End Get
+        End Property
+        Default Public ReadOnly Property Item(ByVal index As Integer) As ListItem
+            Get
+                Return TryCast(m_Items(index), ListItem)
+            End Get
+        End Property
+        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return m_Items.GetEnumerator()
+        End Function
+        Public Shared Narrowing Operator CType(ByVal items As ComboBox.ObjectCollection) As ListItemCollection
+            Return If(items Is Nothing, Nothing, New ListItemCollection(items))
+        End Operator
+    End Class
+
+    ''' <summary>選択入力欄(コンボボックス)の基本。Value は選択項目の値です</summary>
+    Public Class Combo
+        Inherits System.Windows.Forms.ComboBox
+        ''' <summary>選択項目の値(項目がなければ文字)</summary>
+        Public Overridable Property Value As Object
+            Get
+                Dim item As ListItemBase = TryCast(Me.SelectedItem, ListItemBase)
+                Return If(item Is Nothing, CObj(Me.Text), item.Value)
+            End Get
+            Set(value As Object)
+                Me.Text = If(value Is Nothing, "", value.ToString())
+            End Set
+        End Property
     End Class
 
     ''' <summary>検索で一致した項目の一覧</summary>
@@ -455,6 +684,13 @@ Namespace GrapeCity.Win.Input
             End If
         End Sub
 
+        Private ReadOnly m_SentenceModes As New Dictionary(Of Control, ImeSentenceMode)()
+
+        ''' <summary>How the IME splits conversions in a control (kept per control)</summary>
+        Public Sub SetImeSentenceMode(ByVal control As Control, ByVal mode As ImeSentenceMode)
+            If control IsNot Nothing Then m_SentenceModes(control) = mode
+        End Sub
+
         Public Function GetCausesImeEvent(ByVal control As Control) As Boolean
             Return m_Targets.Contains(control)
         End Function
@@ -469,11 +705,27 @@ Namespace GrapeCity.Win.Input
     ''' <summary>入力欄の基底(テキストボックス)</summary>
     Public Class EditBase
         Inherits System.Windows.Forms.TextBox
+        Private validatingNow As Boolean
+        ''' <summary>A Validating handler that moves the focus doesn't validate this box again while it runs (Mono validates on every focus move).</summary>
+        Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
+            If validatingNow Then Return
+            validatingNow = True
+            Try
+                MyBase.OnValidating(e)
+            Finally
+                validatingNow = False
+            End Try
+        End Sub
+    End Class
+
+    ''' <summary>文字の入力欄</summary>
+    Public Class Edit
+        Inherits EditBase
     End Class
 
     ''' <summary>数値の入力欄(値は Decimal、未入力は Nothing)。派生クラスは値の持ち方を GetNumberValue/SetNumberValue で変えられます</summary>
     Public Class Number
-        Inherits EditBase
+        Inherits Edit
         Public Property Value As Object
             Get
                 Return GetNumberValue()
@@ -505,6 +757,7 @@ Namespace GrapeCity.Win.Input
 
     ''' <summary>リストの項目</summary>
     Public Class ListItem
+        Inherits ListItemBase
         Public Sub New()
         End Sub
         Public Sub New(ByVal indent As Integer, ByVal image As Object, ByVal text As String, ByVal description As Object, ByVal value As Object,
@@ -514,8 +767,9 @@ Namespace GrapeCity.Win.Input
         End Sub
         Public Property Image As Object
         Public Property Text As String
+        ''' <summary>表示する文字(コンボの項目)</summary>
+        Public Property Content As String
         Public Property Description As String
-        Public Property Value As Object
         Public Property BackColor As Color
         Public Property Enabled As Boolean = True
         Public Property Tag As Object

@@ -1,6 +1,6 @@
 ' Stand-in for the Infragistics tree, tab and tool-tip types, written for this project from the
-' way its files call them (not the vendor's code). The tree derives from the Windows Forms TreeView,
-' the tab control from TabControl; the tool-tip manager uses a Windows Forms ToolTip.
+' way its files call them (not the vendor's code). The tree derives from the Windows Forms TreeView
+' (the tab control is in UltraWinTabControl.vb); the tool-tip manager uses a Windows Forms ToolTip.
 Namespace Infragistics.Win.UltraWinTree
 
     Public Enum NodeStyle
@@ -200,6 +200,23 @@ Namespace Infragistics.Win.UltraWinTree
                 Return TryCast(MyBase.NextVisibleNode, UltraTreeNode)
             End Get
         End Property
+        Private m_Enabled As Boolean = True
+        ''' <summary>Whether the node can be selected (a disabled node is shown grey and cannot be selected)</summary>
+        Public Property Enabled As Boolean
+            Get
+                Return m_Enabled
+            End Get
+            Set(value As Boolean)
+                m_Enabled = value
+                Me.ForeColor = If(value, Color.Empty, SystemColors.GrayText)
+            End Set
+        End Property
+        ''' <summary>Whether the node is a top node of the tree</summary>
+        Public ReadOnly Property IsRootLevelNode As Boolean
+            Get
+                Return MyBase.Parent Is Nothing
+            End Get
+        End Property
         Public Property CheckedState As CheckState
             Get
                 Return If(Me.Checked, CheckState.Checked, CheckState.Unchecked)
@@ -256,6 +273,15 @@ Namespace Infragistics.Win.UltraWinTree
             Me.NewSelections = newSelections
         End Sub
         Public ReadOnly Property NewSelections As List(Of UltraTreeNode)
+    End Class
+
+    ''' <summary>Arguments of AfterCheck, AfterExpand and AfterCollapse: the node concerned</summary>
+    Public Class NodeEventArgs
+        Inherits EventArgs
+        Public Sub New(ByVal node As UltraTreeNode)
+            Me.TreeNode = node
+        End Sub
+        Public ReadOnly Property TreeNode As UltraTreeNode
     End Class
 
     Public Class BeforeSelectEventArgs
@@ -322,14 +348,25 @@ Namespace Infragistics.Win.UltraWinTree
             node.ImageKey = key : node.SelectedImageKey = key
         End Sub
 
+        Public Shadows Event AfterExpand(ByVal sender As Object, ByVal e As NodeEventArgs)
+        Public Shadows Event AfterCollapse(ByVal sender As Object, ByVal e As NodeEventArgs)
+        Public Shadows Event AfterCheck(ByVal sender As Object, ByVal e As NodeEventArgs)
+
         Protected Overrides Sub OnAfterExpand(e As TreeViewEventArgs)
             ApplyLevelImage(e.Node)
             MyBase.OnAfterExpand(e)
+            RaiseEvent AfterExpand(Me, New NodeEventArgs(TryCast(e.Node, UltraTreeNode)))
         End Sub
 
         Protected Overrides Sub OnAfterCollapse(e As TreeViewEventArgs)
             ApplyLevelImage(e.Node)
             MyBase.OnAfterCollapse(e)
+            RaiseEvent AfterCollapse(Me, New NodeEventArgs(TryCast(e.Node, UltraTreeNode)))
+        End Sub
+
+        Protected Overrides Sub OnAfterCheck(e As TreeViewEventArgs)
+            MyBase.OnAfterCheck(e)
+            RaiseEvent AfterCheck(Me, New NodeEventArgs(TryCast(e.Node, UltraTreeNode)))
         End Sub
 
         Public Event BeforeActivate(ByVal sender As Object, ByVal e As CancelableNodeEventArgs)
@@ -337,7 +374,8 @@ Namespace Infragistics.Win.UltraWinTree
 
         Protected Overrides Sub OnBeforeSelect(e As TreeViewCancelEventArgs)
             Dim activate As New CancelableNodeEventArgs(TryCast(e.Node, UltraTreeNode))
-            RaiseEvent BeforeActivate(Me, activate)
+            If activate.TreeNode IsNot Nothing AndAlso Not activate.TreeNode.Enabled Then activate.Cancel = True
+            If Not activate.Cancel Then RaiseEvent BeforeActivate(Me, activate)
             If activate.Cancel Then
                 e.Cancel = True
             Else
@@ -392,6 +430,23 @@ Namespace Infragistics.Win.UltraWinToolTip
             m_Tip.ToolTipTitle = If(info Is Nothing, "", info.ToolTipTitle)
             m_Tip.SetToolTip(control, If(info Is Nothing OrElse info.Enabled = Infragistics.Win.DefaultableBoolean.False, "", info.ToolTipText))
         End Sub
+        ''' <summary>Shows the control's tool tip at a screen point</summary>
+        Public Sub ShowToolTip(ByVal control As Control, ByVal screenPoint As Point)
+            Dim info As UltraToolTipInfo = GetUltraToolTip(control)
+            If info.Enabled = Infragistics.Win.DefaultableBoolean.False Then Return
+            m_Tip.ToolTipTitle = If(info.ToolTipTitle, "")
+            m_Tip.Show(If(info.ToolTipText, ""), control, control.PointToClient(screenPoint))
+            m_Shown = control
+        End Sub
+
+        ''' <summary>Hides the tool tip shown by ShowToolTip</summary>
+        Public Sub HideToolTip()
+            If m_Shown IsNot Nothing Then m_Tip.Hide(m_Shown)
+            m_Shown = Nothing
+        End Sub
+
+        Private m_Shown As Control
+
         Public Function GetUltraToolTip(ByVal control As Control) As UltraToolTipInfo
             Dim info As UltraToolTipInfo = Nothing
             If Not m_Infos.TryGetValue(control, info) Then

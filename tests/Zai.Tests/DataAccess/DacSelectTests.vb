@@ -18,21 +18,7 @@ Public Class DacSelectTests
     Private Shared ReadOnly KnownGaps As String() = {
         "Zai.Fw.DataAccess ZaiKamokuTaikeiDac.SelectGenponInfo: takes the table name from its caller; a plain empty one makes no statement",
         "Zai.Fw.DataAccess ZaiKessanshoChukiShoGenponDac.SelectInfo: its SQL names @ItemKbn but the method adds no such parameter (fails on SQL Server too)",
-        "Zai.Fw2.DataAccess ZaiFw2BumonKamokuZandakaDac.SelectInfoFw2BumonHaifuCalc: calls UF_ZaiFw2GetBumonHaifuCalc, SQL function not written yet",
-        "Zai.Fw2.DataAccess ZaiFw2VMotochoShiwakeDenpyoDac.SelectInfoFw2SearchMotocho: takes a WHERE condition from its caller; a plain empty one makes no statement",
-        "Zai.Pj.DataAccess ZaiPjYosanResultDac.SelectData: calls UF_ZaiPjGetYosanInfo, SQL function not written yet",
-        "Zai.Pj.DataAccess ZaiPjYosanResultDac.SelectInfoPjYosanTotal: calls UF_ZaiPjGetYosanInfo, SQL function not written yet",
-        "Zai.Pj.DataAccess ZaiPjZandakaResultDac.SelectYosoZandakaData: calls UF_ZaiPjGetYosoZandakaData, SQL function not written yet",
-        "Zai.Pj.DataAccess ZaiPjZandakaResultDac.SelectGokeiHaifuData: calls UF_ZaiPjGetGokeiHaifugakuInfo, SQL function not written yet",
-        "Zai.Fw2.DataAccess ZaiTransferLogicDac.GetKamikiKazeiUriageKyuyoShiharai: calls UP_ZaiShKamikiKazeiUriageKyuyoShiharaiShukei, stored procedure not written yet",
-        "Zai.Sh.DataAccess ZaiShShohizeiCalcLogicDac.GetKamikiKazeiUriageKyuyoShiharai: calls UP_ZaiShKamikiKazeiUriageKyuyoShiharaiShukei, stored procedure not written yet",
-        "Zai.Sh.DataAccess ZaiShShohizeiCalcLogicDac.GetKamokuShukeiMeisai: calls UF_ZaiShGetKamokuShukeihyo, SQL function not written yet",
-        "Zai.Sh.DataAccess ZaiShShohizeiCalcLogicDac.GetShohizeiDenpyoShukei: calls UF_ZaiShGetDenpyoShukei, SQL function not written yet",
-        "Zai.Sh.DataAccess ZaiShShohizeiCalcLogicDac.GetShohizeiDenpyoShukeiYosoku: calls UF_ZaiShGetDenpyoShukei, SQL function not written yet",
-        "Zai.Sh.DataAccess ZaiShShohizeiCalcLogicDac.GetShohizeiDenpyoUchiwakeShukei: calls UF_ZaiShGetDenpyoUchiwake, SQL function not written yet",
-        "Zai.Sh.DataAccess ZaiShShohizeiCalcLogicDac.GetShohizeiDenpyoUchiwakeShukeiBase: calls UF_ZaiShGetDenpyoUchiwakeBase, SQL function not written yet",
-        "Zai.Sh.DataAccess ZaiShShohizeiCalcLogicDac.GetShohizeiErrCheck: calls UP_ZaiShGetShohizeiErrCheck, stored procedure not written yet",
-        "Zai.Sh.DataAccess ZaiShShohizeiCalcLogicDac.GetShohizeiKentoShukei: calls UP_ZaiShGetKentoShukei, stored procedure not written yet"
+        "Zai.Fw2.DataAccess ZaiFw2VMotochoShiwakeDenpyoDac.SelectInfoFw2SearchMotocho: takes a WHERE condition from its caller; a plain empty one makes no statement"
     }
 
     Private Shared ReadOnly FromDate As New Date(2026, 4, 1)

@@ -1,0 +1,42 @@
+Imports Jalnorex.Ixvorio.Framework.Library.Attribute
+Imports Jalnorex.Ixvorio.Zai.Fw.Report
+Imports Jalnorex.Ixvorio.Zai.Fw.Data
+Imports Jalnorex.Ixvorio.Zai.Bm.Data
+
+''' <summary>
+''' 部門別予算管理表の1部門分の帳票。ZaiBmYosanKanriOutputEditControl が HairetsuNumber 番目の
+''' ヘッダと明細を渡す。
+''' </summary>
+<ClassVersion("1.0.0")>
+Public Class ZaiBmYosanKanriOutputEdit
+    Inherits ZaiFwListOutputEditBase
+
+    Public Sub New()
+        MyBase.New()
+        Category = ZaiFwConst.Category.Gt
+        Me.PageSettings.Orientation = GrapeCity.ActiveReports.Document.Section.PageOrientation.Landscape
+        Me.PageSettings.PaperWidth = 11.69306!
+        Me.PageSettings.PaperHeight = 8.268056!
+        Me.PrintWidth = 10.8!
+        Me.lblTitle.Width = 10.8!
+        SetTitle("部門別予算管理表")
+        AddColumn("KamokuName", "科目", "KamokuName", 1.6!, "")
+        AddColumn("TogetsuHassei", "当月実績", "TogetsuHassei", 0.95!, "#,##0")
+        AddColumn("TogetsuYosan", "当月予算", "TogetsuYosan", 0.95!, "#,##0")
+        AddColumn("TogetsuShokaritsu", "消化率(%)", "TogetsuShokaritsu", 0.6!, "#,##0.0")
+        AddColumn("TogetsuRuikei", "累計実績", "TogetsuRuikei", 0.95!, "#,##0")
+        AddColumn("RuikeiYosan", "累計予算", "RuikeiYosan", 0.95!, "#,##0")
+        AddColumn("RuikeiShokaritsu", "消化率(%)", "RuikeiShokaritsu", 0.6!, "#,##0.0")
+        AddColumn("NenkanYosan", "年間予算", "NenkanYosan", 0.95!, "#,##0")
+        AddColumn("NenkanShokaritsu", "消化率(%)", "NenkanShokaritsu", 0.6!, "#,##0.0")
+    End Sub
+
+    Private Sub ZaiBmYosanKanriOutputEdit_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+        Dim customInfo As ZaiBmYosanKanriOutputResultData = CType(Me.OutputInfo.Customize, ZaiBmYosanKanriOutputResultData)
+        Dim header As DataRow = customInfo.YosanKanriHeaderDs(customInfo.HairetsuNumber).Tables(0).Rows(0)
+        AddHeaderText("txtBumonName", Convert.ToString(header("BumonCode")) & " " & Convert.ToString(header("BumonName")) & "　" & Convert.ToString(header("ShoTitle")))
+        AddHeaderText("txtKikan", WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD")) & "　（単位：" & Convert.ToString(header("Tanni")) & "）")
+        Me.DataSource = customInfo.YosanKanriMeisaiDs(customInfo.HairetsuNumber).Tables(0)
+    End Sub
+
+End Class

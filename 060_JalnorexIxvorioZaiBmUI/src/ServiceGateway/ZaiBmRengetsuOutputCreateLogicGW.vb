@@ -1,0 +1,28 @@
+Imports Jalnorex.Ixvorio.Framework.UI.ServiceGateway
+Imports Jalnorex.Ixvorio.Framework.Data
+Imports Jalnorex.Ixvorio.Zai.Ms.Data
+Imports Jalnorex.Ixvorio.Zai.Gt.Data
+Imports Jalnorex.Ixvorio.Zai.Bm.Data
+Imports Jalnorex.Ixvorio.Zai.Fw.Data
+Imports Jalnorex.Ixvorio.Zai.Fw2.Data
+
+Namespace ServiceGateway
+
+    ''' <summary>
+    ''' Gateway to ZaiBmRengetsuOutputCreateLogic (Zai.Bm.BusinessLogic). No Bm service-gateway part ships with the code, so
+    ''' the gateway the screens create stands here, in its namespace.
+    ''' </summary>
+    Public Class ZaiBmRengetsuOutputCreateLogicGW
+        Inherits ServiceGatewayBase
+
+        Public Function CreateReportData(ByVal userContext As UserContextData, ByVal bumonRengetsuInputData As ZaiBumonRengetsuInputData) As ZaiBmRengetsuOutputResultData
+
+            Dim args As Object() = New Object() {bumonRengetsuInputData}
+            Dim result As Object = Me.Invoke(userContext, "CreateReportData", args)
+            Return CType(result, ZaiBmRengetsuOutputResultData)
+
+        End Function
+
+    End Class
+
+End Namespace

@@ -1,0 +1,70 @@
+Imports System.IO
+Imports System.Text.RegularExpressions
+Imports Jalnorex.Ixvorio.Framework.Report.Engine
+Imports Jalnorex.Ixvorio.Zai.Fw.Report
+Imports Jalnorex.Ixvorio.Zai.Sh.Data
+
+''' <summary>
+''' The consumption-tax calculation sheet for taxable purchases (053
+''' ZaiShKeisanKazeiShiireOutputEditControl and the ZaiShKeisanShiireOutputEdit it runs per split
+''' period) printed for the seeded client: a period with rows gives a page with its accounts and
+''' the header's totals, an empty period gives none.
+''' </summary>
+<Collection("Database")>
+Public Class ShKeisanReportTests
+
+    <Fact>
+    Public Sub KazeiShiirePrintsThePeriodWithRowsAndItsTotals()
+        Dim context = Program.CreateMenu().UserContext
+        Dim id As Integer = ZaiShConst.ShohizeiUchiwakeID.KazeiShiire
+
+        Dim result As New ZaiShKeisanOutputResultData()
+        Dim headers(16) As List(Of CZaiKeisanOutputHeaderData)
+        Dim meisais(16) As List(Of CZaiKeisanOutputMeisaiData)
+        headers(id) = New List(Of CZaiKeisanOutputHeaderData)()
+        meisais(id) = New List(Of CZaiKeisanOutputMeisaiData)()
+        For kikan As Integer = 0 To 1
+            Dim header As New CZaiKeisanOutputHeaderData()
+            Dim h = header.C_ZaiKeisanOutputHeader.NewC_ZaiKeisanOutputHeaderRow()
+            h("ChohyoName") = "課税仕入れ計算書"
+            h("KomonsakiCode") = "1001"
+            h("ZeinukiTorihikiKingakuGokei") = 300000D
+            h("ZeinukiTorihikiShohizeiGokei") = 30000D
+            h("ZeinukiZeikomiKingakuGokei") = 330000D
+            header.C_ZaiKeisanOutputHeader.AddC_ZaiKeisanOutputHeaderRow(h)
+            headers(id).Add(header)
+            Dim meisai As New CZaiKeisanOutputMeisaiData()
+            If kikan = 1 Then
+                Dim m = meisai.C_ZaiKeisanOutputMeisai.NewC_ZaiKeisanOutputMeisaiRow()
+                m.KamokuCode = "511"
+                m.HyojiName = "仕入高"
+                m.ZeinukiTorihikiKingaku = 300000D
+                m.ZeinukiTorihikiShohizei = 30000D
+                m.TotalKingaku = 330000D
+                meisai.C_ZaiKeisanOutputMeisai.AddC_ZaiKeisanOutputMeisaiRow(m)
+            End If
+            meisais(id).Add(meisai)
+        Next
+        result.KeisanOutputHeaderDs = headers
+        result.KeisanOutputMeisaiDs = meisais
+
+        Dim info As New PrintShijiDataInfo()
+        info.Add("ZaiShKeisanKazeiShiireOutputEditControl", Nothing, result)
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
+        Directory.CreateDirectory(dir)
+        Dim before = Directory.GetFiles(dir, "ZaiShKeisanKazeiShiireOutputEditControl-*")
+        Using frm As New frmZaiFwPrintShijiBase()
+            frm.UserContext = context
+            DirectCast(frm.Controls.Find("optPdf", True)(0), RadioButton).Checked = True
+            frm.ReportStartCallingAuto(info)
+        End Using
+
+        Dim text As String = File.ReadAllText(Directory.GetFiles(dir, "ZaiShKeisanKazeiShiireOutputEditControl-*").Except(before).Single())
+        ' Period 0 has no rows and prints no page; period 1 prints its account and the totals.
+        Assert.Matches(New Regex("=== Page 1 / 1 ", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" HyojiName: 仕入高\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" ZeinukiTorihikiShohizei: 30,000\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" ZeinukiZeikomiKingakuGokei: 330,000\r?$", RegexOptions.Multiline), text)
+    End Sub
+
+End Class
