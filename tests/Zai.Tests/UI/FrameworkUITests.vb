@@ -1,4 +1,3 @@
-Imports System.Threading
 Imports Infragistics.Win.UltraWinTree
 Imports Jalnorex.Ixvorio.Framework.UI
 
@@ -8,9 +7,16 @@ Imports Jalnorex.Ixvorio.Framework.UI
 ''' the overwrite switch of a result field tells its screen when it changes (the screen then restores
 ''' or keeps the computed value), an amount field's CalculateValue (the number totals are summed from),
 ''' and the era date field's own check and value.
-''' Each case runs on an STA thread of its own.
+''' Each case runs on the UI thread of a MenuThread (a running message loop that closes the message boxes it shows).
 ''' </summary>
 Public Class FrameworkUITests
+    Implements IClassFixture(Of MenuJobTests.MenuThread)
+
+    Private ReadOnly ui As MenuJobTests.MenuThread
+
+    Public Sub New(ui As MenuJobTests.MenuThread)
+        Me.ui = ui
+    End Sub
 
     <Fact>
     Public Sub FunctionKeyOnTheBarReachesTheShownPage()
@@ -116,19 +122,12 @@ Public Class FrameworkUITests
         Assert.False(required)
     End Sub
 
-    Private Shared Sub OnUiThread(body As Action)
-        Dim failure As Exception = Nothing
-        Dim t As New Thread(Sub()
-                                Try
-                                    body()
-                                Catch ex As Exception
-                                    failure = ex
-                                End Try
-                            End Sub)
-        t.SetApartmentState(ApartmentState.STA)
-        t.Start()
-        If Not t.Join(TimeSpan.FromSeconds(60)) Then Throw New TimeoutException("the UI thread did not finish")
-        If failure IsNot Nothing Then Throw New Exception("the UI thread failed", failure)
+    Private Sub OnUiThread(body As Action)
+        Dim failure As String = ui.Run(Function()
+                                           body()
+                                           Return Nothing
+                                       End Function, TimeSpan.FromSeconds(60))
+        Assert.True(failure Is Nothing, failure)
     End Sub
 
 End Class
