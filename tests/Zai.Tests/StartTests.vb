@@ -10,32 +10,34 @@ Public Class StartTests
 
     <Fact>
     Public Sub StartShowsMainMenuWithItsPages()
-        Dim messages As New List(Of String)()
-        ' A message box would wait for a click: note its text and close it, so the test fails
-        ' with what the program said instead of hanging.
-        Dim watch As New Timer() With {.Interval = 200}
-        AddHandler watch.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                       If f.Modal Then
-                                           messages.Add(f.Text & ": " & String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
-                                           f.Close()
-                                       End If
-                                   Next
-                               End Sub
-        watch.Start()
-        Dim menu = Program.CreateMenu()
-        Try
-            menu.Show()
-            Application.DoEvents()
-            Assert.Empty(messages)
-            Assert.True(menu.Visible)
-            Dim page = menu.Controls.Find("pnlPage", True).Single().Controls.OfType(Of ZaiFwMenuPageBase)().FirstOrDefault()
-            Assert.NotNull(page)
-            Assert.NotEmpty(menu.MenuData.M_ZaiMenuControl)
-        Finally
-            watch.Stop()
-            menu.Close()
-        End Try
+        UiThread.Run(Sub()
+                         Dim messages As New List(Of String)()
+                         ' A message box would wait for a click: note its text and close it, so the test fails
+                         ' with what the program said instead of hanging.
+                         Dim watch As New Timer() With {.Interval = 200}
+                         AddHandler watch.Tick, Sub()
+                                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                                        If f.Modal Then
+                                                            messages.Add(f.Text & ": " & String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
+                                                            f.Close()
+                                                        End If
+                                                    Next
+                                                End Sub
+                         watch.Start()
+                         Dim menu = Program.CreateMenu()
+                         Try
+                             menu.Show()
+                             Application.DoEvents()
+                             Assert.Empty(messages)
+                             Assert.True(menu.Visible)
+                             Dim page = menu.Controls.Find("pnlPage", True).Single().Controls.OfType(Of ZaiFwMenuPageBase)().FirstOrDefault()
+                             Assert.NotNull(page)
+                             Assert.NotEmpty(menu.MenuData.M_ZaiMenuControl)
+                         Finally
+                             watch.Stop()
+                             menu.Close()
+                         End Try
+                     End Sub)
     End Sub
 
 End Class

@@ -59,11 +59,13 @@ Public Class ErrorCheckListReportTests
         Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
         Directory.CreateDirectory(dir)
         Dim before = Directory.GetFiles(dir)
-        Using frm As New frmZaiFwPrintShijiBase()
-            frm.UserContext = context
-            DirectCast(frm.Controls.Find("optPdf", True)(0), RadioButton).Checked = True
-            frm.ReportStartCallingAuto(info)
-        End Using
+        UiThread.Run(Sub()
+                         Using frm As New frmZaiFwPrintShijiBase()
+                             frm.UserContext = context
+                             DirectCast(frm.Controls.Find("optPdf", True)(0), RadioButton).Checked = True
+                             frm.ReportStartCallingAuto(info)
+                         End Using
+                     End Sub)
 
         Dim text As String = File.ReadAllText(Directory.GetFiles(dir).Except(before).Single())
         ' One error row of the two: the count in the header is 1, and the error row's amount prints.

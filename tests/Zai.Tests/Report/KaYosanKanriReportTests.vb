@@ -50,11 +50,13 @@ Public Class KaYosanKanriReportTests
         Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
         Directory.CreateDirectory(dir)
         Dim before = Directory.GetFiles(dir, "ZaiKaYosanKanriOutputEditControl-*")
-        Using frm As New frmZaiFwPrintShijiBase()
-            frm.UserContext = context
-            DirectCast(frm.Controls.Find("optPdf", True)(0), RadioButton).Checked = True
-            frm.ReportStartCallingAuto(info)
-        End Using
+        UiThread.Run(Sub()
+                         Using frm As New frmZaiFwPrintShijiBase()
+                             frm.UserContext = context
+                             DirectCast(frm.Controls.Find("optPdf", True)(0), RadioButton).Checked = True
+                             frm.ReportStartCallingAuto(info)
+                         End Using
+                     End Sub)
 
         Dim text As String = File.ReadAllText(Directory.GetFiles(dir, "ZaiKaYosanKanriOutputEditControl-*").Except(before).Single())
         ' Month 1 has no rows and gives no page; month 2 gives one.

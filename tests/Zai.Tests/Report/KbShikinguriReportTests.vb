@@ -21,11 +21,13 @@ Public Class KbShikinguriReportTests
         Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
         Directory.CreateDirectory(dir)
         Dim before = Directory.GetFiles(dir, "ZaiKbShikinguriOutputEdit-*")
-        Using frm As New frmZaiFwPrintShijiBase()
-            frm.UserContext = context
-            DirectCast(frm.Controls.Find("optPdf", True)(0), RadioButton).Checked = True
-            frm.ReportStartCallingAuto(info)
-        End Using
+        UiThread.Run(Sub()
+                         Using frm As New frmZaiFwPrintShijiBase()
+                             frm.UserContext = context
+                             DirectCast(frm.Controls.Find("optPdf", True)(0), RadioButton).Checked = True
+                             frm.ReportStartCallingAuto(info)
+                         End Using
+                     End Sub)
 
         Dim text As String = File.ReadAllText(Directory.GetFiles(dir, "ZaiKbShikinguriOutputEdit-*").Except(before).Single())
         ' The seeded fiscal year starts in April: the twelve month columns run 4 to 3, in yen.

@@ -59,11 +59,13 @@ Public Class PjSonnekiReportTests
         Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
         Directory.CreateDirectory(dir)
         Dim before = Directory.GetFiles(dir, "ZaiPjSonnekiOutputEditControl-*")
-        Using frm As New frmZaiFwPrintShijiBase()
-            frm.UserContext = context
-            DirectCast(frm.Controls.Find("optPdf", True)(0), RadioButton).Checked = True
-            frm.ReportStartCallingAuto(info)
-        End Using
+        UiThread.Run(Sub()
+                         Using frm As New frmZaiFwPrintShijiBase()
+                             frm.UserContext = context
+                             DirectCast(frm.Controls.Find("optPdf", True)(0), RadioButton).Checked = True
+                             frm.ReportStartCallingAuto(info)
+                         End Using
+                     End Sub)
 
         Dim text As String = File.ReadAllText(Directory.GetFiles(dir, "ZaiPjSonnekiOutputEditControl-*").Except(before).Single())
         ' Only month 1 prints: its amount under the fifth column, in brackets the account name.

@@ -22,12 +22,14 @@ Public Class PrintShijiOrderReportTests
         Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
         Directory.CreateDirectory(dir)
         Dim before = Directory.GetFiles(dir)
-        Using frm As New frmZaiFwPrintShijiBase()
-            frm.UserContext = context
-            frm.OutputOrderDirection = frmFwkPrintShijiBase.Direction.Desc
-            DirectCast(frm.Controls.Find("optPdf", True)(0), RadioButton).Checked = True
-            frm.ReportStartCalling(list)
-        End Using
+        UiThread.Run(Sub()
+                         Using frm As New frmZaiFwPrintShijiBase()
+                             frm.UserContext = context
+                             frm.OutputOrderDirection = frmFwkPrintShijiBase.Direction.Desc
+                             DirectCast(frm.Controls.Find("optPdf", True)(0), RadioButton).Checked = True
+                             frm.ReportStartCalling(list)
+                         End Using
+                     End Sub)
         Dim text As String = File.ReadAllText(Directory.GetFiles(dir).Except(before).Single())
 
         Dim days = Regex.Matches(text, " TeishutsuHi: (\d+)\r?$", RegexOptions.Multiline).Cast(Of Match)().Select(Function(m) m.Groups(1).Value).ToArray()

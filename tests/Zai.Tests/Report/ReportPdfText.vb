@@ -15,11 +15,13 @@ Friend Module ReportPdfText
         Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
         Directory.CreateDirectory(dir)
         Dim before = Directory.GetFiles(dir)
-        Using frm As New frmZaiFwPrintShijiBase()
-            frm.UserContext = context
-            DirectCast(frm.Controls.Find("optPdf", True)(0), RadioButton).Checked = True
-            frm.ReportStartCallingAuto(info)
-        End Using
+        UiThread.Run(Sub()
+                         Using frm As New frmZaiFwPrintShijiBase()
+                             frm.UserContext = context
+                             DirectCast(frm.Controls.Find("optPdf", True)(0), RadioButton).Checked = True
+                             frm.ReportStartCallingAuto(info)
+                         End Using
+                     End Sub)
         Return File.ReadAllText(Directory.GetFiles(dir).Except(before).Single())
     End Function
 

@@ -53,11 +53,13 @@ Public Class ShKeisanReportTests
         Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
         Directory.CreateDirectory(dir)
         Dim before = Directory.GetFiles(dir, "ZaiShKeisanKazeiShiireOutputEditControl-*")
-        Using frm As New frmZaiFwPrintShijiBase()
-            frm.UserContext = context
-            DirectCast(frm.Controls.Find("optPdf", True)(0), RadioButton).Checked = True
-            frm.ReportStartCallingAuto(info)
-        End Using
+        UiThread.Run(Sub()
+                         Using frm As New frmZaiFwPrintShijiBase()
+                             frm.UserContext = context
+                             DirectCast(frm.Controls.Find("optPdf", True)(0), RadioButton).Checked = True
+                             frm.ReportStartCallingAuto(info)
+                         End Using
+                     End Sub)
 
         Dim text As String = File.ReadAllText(Directory.GetFiles(dir, "ZaiShKeisanKazeiShiireOutputEditControl-*").Except(before).Single())
         ' Period 0 has no rows and prints no page; period 1 prints its account and the totals.

@@ -10,13 +10,7 @@ Imports Jalnorex.Ixvorio.Framework.UI
 ''' Each case runs on the UI thread of a MenuThread (a running message loop that closes the message boxes it shows).
 ''' </summary>
 Public Class FrameworkUITests
-    Implements IClassFixture(Of MenuJobTests.MenuThread)
-
-    Private ReadOnly ui As MenuJobTests.MenuThread
-
-    Public Sub New(ui As MenuJobTests.MenuThread)
-        Me.ui = ui
-    End Sub
+    Private ReadOnly ui As MenuJobTests.MenuThread = UiThread.Common
 
     <Fact>
     Public Sub FunctionKeyOnTheBarReachesTheShownPage()

@@ -11,13 +11,7 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' </summary>
 <Collection("Database")>
 Public Class UIBaseFormTests
-    Implements IClassFixture(Of MenuJobTests.MenuThread)
-
-    Private ReadOnly ui As MenuJobTests.MenuThread
-
-    Public Sub New(ui As MenuJobTests.MenuThread)
-        Me.ui = ui
-    End Sub
+    Private ReadOnly ui As MenuJobTests.MenuThread = UiThread.Common
 
     ''' <summary>The screens and who opens them.</summary>
     Public Shared Iterator Function Screens() As IEnumerable(Of Object())

@@ -14,13 +14,7 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' </summary>
 <Collection("Database")>
 Public Class UIBaseRuleTests
-    Implements IClassFixture(Of MenuJobTests.MenuThread)
-
-    Private ReadOnly ui As MenuJobTests.MenuThread
-
-    Public Sub New(ui As MenuJobTests.MenuThread)
-        Me.ui = ui
-    End Sub
+    Private ReadOnly ui As MenuJobTests.MenuThread = UiThread.Common
 
     <Fact>
     Public Sub PeriodDialogRefusesAnEmptyPeriod()
