@@ -117,7 +117,7 @@ Partial Public Class frmZaiMsKusTanaoroshi
 
     End Sub
 
-    Private Sub ZaiMsKakuchoHojoInterface_SetFirstFocus() Implements ZaiMsKakuchoHojoInterface.SetFirstFocus
+    Private Sub SetFirstFocus() Implements ZaiMsKakuchoHojoInterface.SetFirstFocus
         Me.shtTanaoroshi.ActivePosition = New Position(SheetColumn.Tekiyo, 0)
         Me.shtTanaoroshi.Focus()
         ' This covers the case where Focus() did not make the sheet the active control, so later

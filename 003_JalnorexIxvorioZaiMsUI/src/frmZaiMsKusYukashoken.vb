@@ -247,7 +247,7 @@ Partial Public Class frmZaiMsKusYukashoken
     ''' <summary>最初にフォーカスをセット<br/>
     ''' ※フォーカスをセットできる<br/>
     ''' コントロールを先頭にする</summary>
-    Private Sub ZaiMsKakuchoHojoInterface_SetFirstFocus() Implements ZaiMsKakuchoHojoInterface.SetFirstFocus
+    Private Sub SetFirstFocus() Implements ZaiMsKakuchoHojoInterface.SetFirstFocus
         shtYukashoken.ActivePosition = New GrapeCity.Win.ElTabelle.Position(SheetColumn.Kubun, 0)
         shtYukashoken.Focus()
         ' If Focus() did not make the sheet the active control, it is assigned directly so the

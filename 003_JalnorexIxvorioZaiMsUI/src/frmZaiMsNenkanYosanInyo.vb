@@ -1013,7 +1013,7 @@ Public Class frmZaiMsNenkanYosanInyo
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub SetcboList()
-        Dim listItem As ComboItem
+        Dim listItem As GrapeCity.Win.Input.ComboItem
 
         '区分名称情報のインデックスを作成
         If OutputKbn.Equals(Yokuki) Then
@@ -1024,7 +1024,7 @@ Public Class frmZaiMsNenkanYosanInyo
                 ' The item with ID KbnNameID6 is offered only when BumonKanriShiyoKbn is set. This
                 ' needs at least one row in M_ZaiBasicInfo.
                 If (Not filteredRows(i).KbnNameItemID = KbnNameID6) OrElse (basicInfoData.M_ZaiBasicInfo.Item(0).BumonKanriShiyoKbn = True) Then
-                    listItem = New ComboItem()
+                    listItem = New GrapeCity.Win.Input.ComboItem()
                     listItem.Value = filteredRows(i).KbnNameItemID
                     listItem.Content = filteredRows(i).KbnNameItemName1
 
@@ -1039,7 +1039,7 @@ Public Class frmZaiMsNenkanYosanInyo
             Dim filteredRows = CType(kbnNameInfoData.M_ZaiKbnNameInfo.Select("KbnNameID = 49"), ZaiKbnNameInfoData.M_ZaiKbnNameInfoRow())
             For i As Integer = 0 To filteredRows.Length - 1
                 If (Not filteredRows(i).KbnNameItemID = KbnNameID6) OrElse (basicInfoData.M_ZaiBasicInfo.Item(0).BumonKanriShiyoKbn = True) Then
-                    listItem = New ComboItem()
+                    listItem = New GrapeCity.Win.Input.ComboItem()
                     listItem.Value = filteredRows(i).KbnNameItemID
                     listItem.Content = filteredRows(i).KbnNameItemName1
 

@@ -138,7 +138,7 @@ Partial Public Class frmZaiMsShiwakeJishoZaimu2Input
                     End If
                 ElseIf Me.CurrentImplantGuide Is Me.KeyTekiyoGuide Then
                     '適用(キー)項目の時
-                    Dim resultRow As Zai0036_TekiyoGuideRow = Me.KeyTekiyoGuide.GetSelectRow_Meisai(CInt(selectCode))
+                    Dim resultRow As ZaiTekiyoKeyMeisaiData.M_ZaiTekiyoKeyMeisaiRow = Me.KeyTekiyoGuide.GetSelectRow_Meisai(CInt(selectCode))
                     If resultRow IsNot Nothing AndAlso (Not resultRow.IsKazeiKbnNull OrElse Not resultRow.IsSeikyuKbnNull) Then
 
                         ' KariKashiKbn "0" fills the debit side and "1" the credit side. Any other
@@ -200,7 +200,7 @@ Partial Public Class frmZaiMsShiwakeJishoZaimu2Input
 
                 ElseIf Me.CurrentImplantGuide Is Me.CodeTekiyoGuide Then
                     '適用(コード)項目の時
-                    Dim resultRow As Zai0037_TekiyoGuideRow = Me.CodeTekiyoGuide.GetSelectRow(selectCode.ToString())
+                    Dim resultRow As ZaiTekiyoCodeData.M_ZaiTekiyoCodeRow = Me.CodeTekiyoGuide.GetSelectRow(selectCode.ToString())
                     If resultRow IsNot Nothing AndAlso (Not resultRow.IsKazeiKbnNull OrElse Not resultRow.IsSeikyuKbnNull) Then
 
                         If resultRow.KariKashiKbn.Equals("0") Then

@@ -120,9 +120,7 @@ Partial Public Class frmZaiMsShiwakeJishoZaimu2Input
 
                 Me.DeleteShiwakeDenpyo()
 
-                ' Rebinding returns a new key holder, which replaces the stored one. Later
-                ' operations use this returned holder.
-                m_ShiwakeJishoKeyHolder = ReBindShiwakeDenpyo(False)
+                ReBindShiwakeDenpyo(False)
 
 
                 dgdShiwakeJishoMeisai.Redraw = True

@@ -576,8 +576,8 @@ Partial Public Class frmZaiMsShiwakeJishoZaimu2Input
             txtZeinukiKingaku.DBValue = DBNull.Value
 
             ' Alignment and margins are reset only when they differ from the middle setting.
-            If txtKingaku.TextVAlign <> AlignVertical.Middle Then
-                txtKingaku.TextVAlign = AlignVertical.Middle
+            If txtKingaku.TextVAlign <> GrapeCity.Win.Input.AlignVertical.Middle Then
+                txtKingaku.TextVAlign = GrapeCity.Win.Input.AlignVertical.Middle
                 txtKingaku.TextMargins = New GrapeCity.Win.Input.Margins(1, 1, 1, 1)
             End If
             '拡張摘要をクリア

@@ -325,7 +325,7 @@ Partial Public Class frmZaiKsCSVKessanshoMappingInput
     Private Sub SetTree()
 
         'ローカル変数定義
-        Dim fillter As Zai.Fw.Data.ZaiEtaxKanjoKamokuData.M_ZaiEtaxKanjoKamokuRow
+        Dim fillter As FillterValue
         Dim matchItem As List(Of Zai.Fw.Data.ZaiEtaxKanjoKamokuData.M_ZaiEtaxKanjoKamokuRow)
         Dim baseRow As Zai.Fw.Data.ZaiEtaxKanjoKamokuData.M_ZaiEtaxKanjoKamokuRow
         Dim baseNode As New UltraTreeNode

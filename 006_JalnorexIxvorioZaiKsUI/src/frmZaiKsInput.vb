@@ -604,6 +604,9 @@ Public Class frmZaiKsInput
     Private Sub frmZaiKsInput_Closing(ByVal sender As Object, ByVal e As CancelEventArgs) Handles MyBase.Closing
         Try
 
+            ' Load may close the form before any page is shown (lock refused, settings
+            ' dialog cancelled); then there is nothing to check or save, only the lock to free.
+            If CurrentPage IsNot Nothing Then
             If (CurrentPage.Name.Equals(ClassChuki)) Then
                 m_ChukiByteCheck = CType(CurrentPage, frmZaiKsChukiInput)
                 If m_ChukiByteCheck.ByteCheck(m_ByteCheckFlg) Then
@@ -624,6 +627,7 @@ Public Class frmZaiKsInput
             ' The save runs on every close that passes the checks; CloseSave shows its own
             ' errors and the close goes on.
             CloseSave()
+            End If
             Dim parent As FormBase = FormController.Instance.FindParentForm(Me)
 
             '排他解除

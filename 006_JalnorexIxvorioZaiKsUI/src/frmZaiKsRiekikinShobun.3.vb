@@ -27,7 +27,7 @@ Partial Public Class frmZaiKsRiekikinShobun
 
             ' Any answer other than No goes on to overwrite every item name with its standard
             ' name.
-            If UIUtil.ShowMessage(ParentForm.UserContext, MessageID.Zai_Con_BackDefaultKomokuName) = DialogResult.No Then Exit Sub
+            If UIUtil.ShowMessage(ParentForm.UserContext, "Zai_Con_BackDefaultKomokuName") = DialogResult.No Then Exit Sub
 
             '初期名称セット
             txtRiekiNiniTsumitateTorikuzushiName.DBValue = GenponNameValue(ZaiKsConst.RiekiKomokuName.riekiNiniTsumitateTorikuzushiName)
@@ -229,7 +229,7 @@ Partial Public Class frmZaiKsRiekikinShobun
     ''' This reads the period-1 amount for an item. Exactly one matching row gives its amount; zero
     ''' or several give DBNull.
     ''' </summary>
-    Private Property KingakuValue(ByVal Column As ZaiKsConst.RiekiKomokuName) As Object
+    Friend Default Property KingakuValue(ByVal Column As ZaiKsConst.RiekiKomokuName) As Object
         Get
             Dim rows() As Ixvorio.Zai.Fw.Data.ZaiKessanshoRiekikinShobunData.M_ZaiKessanshoRiekikinShobunRow = Me.GetRiekikinShobunRow(Column)
             If rows.Length = 1 Then

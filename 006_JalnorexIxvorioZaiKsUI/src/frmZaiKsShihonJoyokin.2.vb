@@ -114,7 +114,7 @@ Partial Public Class frmZaiKsShihonJoyokin
     Private Sub SetData()
         '項目データの設定
         '*** 2014.01.17 順序変更 ***
-        txtSonotaShihonJoyokinName.DBValue = Me.Item(ZaiKsConst.RiekiKomokuName.SonotaShihonJoyokinName)
+        txtSonotaShihonJoyokinName.DBValue = Me(ZaiKsConst.RiekiKomokuName.SonotaShihonJoyokinName)
         '金額
         With txtSonotaShihonJoyokinKingaku
             ' The raw value goes into the field. Only the displayed copy is clipped to the
@@ -125,60 +125,60 @@ Partial Public Class frmZaiKsShihonJoyokin
         '*** 2014.01.17 順序変更 ***
 
         '処分予定株式数（項目）
-        txtSonotaBunshoNaiyo.DBValue = Me.Item(ZaiKsConst.RiekiKomokuName.SonotaBunshoNaiyo)
+        txtSonotaBunshoNaiyo.DBValue = Me(ZaiKsConst.RiekiKomokuName.SonotaBunshoNaiyo)
 
         '利益準備金：額
-        txtSonotaRiekiJunbiName.DBValue = Me.Item(ZaiKsConst.RiekiKomokuName.SonotaRiekiJunbiName)
+        txtSonotaRiekiJunbiName.DBValue = Me(ZaiKsConst.RiekiKomokuName.SonotaRiekiJunbiName)
         '金額
         txtSonotaRiekiJunbiKingaku.DBValue = KingakuValue(ZaiKsConst.RiekiKomokuName.SonotaRiekiJunbiName, m_RiekikinData, m_usercontext)
         '役員賞与：額
-        txtSonotaYakuinShoyoName.DBValue = Me.Item(ZaiKsConst.RiekiKomokuName.SonotaYakuinShoyoName)
+        txtSonotaYakuinShoyoName.DBValue = Me(ZaiKsConst.RiekiKomokuName.SonotaYakuinShoyoName)
         '金額
         txtSonotaYakuinShoyoKingaku.DBValue = KingakuValue(ZaiKsConst.RiekiKomokuName.SonotaYakuinShoyoName, m_RiekikinData, m_usercontext)
         '新築積立金：額
-        txtSonotaNiniTsumitateName.DBValue = Me.Item(ZaiKsConst.RiekiKomokuName.SonotaNiniTsumitateName)
+        txtSonotaNiniTsumitateName.DBValue = Me(ZaiKsConst.RiekiKomokuName.SonotaNiniTsumitateName)
         '金額
         txtSonotaNiniTsumitateKingaku.DBValue = KingakuValue(ZaiKsConst.RiekiKomokuName.SonotaNiniTsumitateName, m_RiekikinData, m_usercontext)
         '海外市場開拓準備金：額
-        txtSonotaKaigaiToshiName.DBValue = Me.Item(ZaiKsConst.RiekiKomokuName.SonotaKaigaiToshiName)
+        txtSonotaKaigaiToshiName.DBValue = Me(ZaiKsConst.RiekiKomokuName.SonotaKaigaiToshiName)
         '金額
         txtSonotaKaigaiToshiKingaku.DBValue = KingakuValue(ZaiKsConst.RiekiKomokuName.SonotaKaigaiToshiName, m_RiekikinData, m_usercontext)
         '特定渇損失準備金：額
-        txtSonotaTokuShokyakuName.DBValue = Me.Item(ZaiKsConst.RiekiKomokuName.SonotaTokuShokyakuName)
+        txtSonotaTokuShokyakuName.DBValue = Me(ZaiKsConst.RiekiKomokuName.SonotaTokuShokyakuName)
         '金額
         txtSonotaTokuShokyakuKingaku.DBValue = KingakuValue(ZaiKsConst.RiekiKomokuName.SonotaTokuShokyakuName, m_RiekikinData, m_usercontext)
         '固定資産圧縮積立金：額
-        txtSonotaKoteiShisanName.DBValue = Me.Item(ZaiKsConst.RiekiKomokuName.SonotaKoteiShisanName)
+        txtSonotaKoteiShisanName.DBValue = Me(ZaiKsConst.RiekiKomokuName.SonotaKoteiShisanName)
         '金額
         txtSonotaKoteiShisanKingaku.DBValue = KingakuValue(ZaiKsConst.RiekiKomokuName.SonotaKoteiShisanName, m_RiekikinData, m_usercontext)
         '買換資産圧縮積立金：額
-        txtSonotaKaikaeShisanName.DBValue = Me.Item(ZaiKsConst.RiekiKomokuName.SonotaKaikaeShisanName)
+        txtSonotaKaikaeShisanName.DBValue = Me(ZaiKsConst.RiekiKomokuName.SonotaKaikaeShisanName)
         '金額
         txtSonotaKaikaeShisanKingaku.DBValue = KingakuValue(ZaiKsConst.RiekiKomokuName.SonotaKaikaeShisanName, m_RiekikinData, m_usercontext)
         '厚縮記帳積立金：額
-        txtSonotaAsshukuKanjoName.DBValue = Me.Item(ZaiKsConst.RiekiKomokuName.SonotaAsshukuKanjoName)
+        txtSonotaAsshukuKanjoName.DBValue = Me(ZaiKsConst.RiekiKomokuName.SonotaAsshukuKanjoName)
         '金額
         txtSonotaAsshukuKanjoKingaku.DBValue = KingakuValue(ZaiKsConst.RiekiKomokuName.SonotaAsshukuKanjoName, m_RiekikinData, m_usercontext)
         '配当準備金：額
-        txtSonotaHaitoJunbiName.DBValue = Me.Item(ZaiKsConst.RiekiKomokuName.SonotaHaitoJunbiName)
+        txtSonotaHaitoJunbiName.DBValue = Me(ZaiKsConst.RiekiKomokuName.SonotaHaitoJunbiName)
         '金額
         txtSonotaHaitoJunbiKingaku.DBValue = KingakuValue(ZaiKsConst.RiekiKomokuName.SonotaHaitoJunbiName, m_RiekikinData, m_usercontext)
         '退職給付：額
-        txtSonotaTaishokuKyufuName.DBValue = Me.Item(ZaiKsConst.RiekiKomokuName.SonotaTaishokuKyufuName)
+        txtSonotaTaishokuKyufuName.DBValue = Me(ZaiKsConst.RiekiKomokuName.SonotaTaishokuKyufuName)
         '金額
         txtSonotaTaishokuKyufuKingaku.DBValue = KingakuValue(ZaiKsConst.RiekiKomokuName.SonotaTaishokuKyufuName, m_RiekikinData, m_usercontext)
         ''Ver.1.1.0追加 START
         '別途積立金：額
-        txtSonotaBettoTsumitateName.DBValue = Me.Item(ZaiKsConst.RiekiKomokuName.SonotaBettoTsumitateName)
+        txtSonotaBettoTsumitateName.DBValue = Me(ZaiKsConst.RiekiKomokuName.SonotaBettoTsumitateName)
         '金額
         txtSonotaBettoTsumitateKingaku.DBValue = KingakuValue(ZaiKsConst.RiekiKomokuName.SonotaBettoTsumitateName, m_RiekikinData, m_usercontext)
         '別途積立金以外の任意積立金：額
-        txtSonotaSonotaNiniTsumitateName.DBValue = Me.Item(ZaiKsConst.RiekiKomokuName.SonotaSonotaNiniTsumitateName)
+        txtSonotaSonotaNiniTsumitateName.DBValue = Me(ZaiKsConst.RiekiKomokuName.SonotaSonotaNiniTsumitateName)
         '金額
         txtSonotaSonotaNiniTsumitateKingaku.DBValue = KingakuValue(ZaiKsConst.RiekiKomokuName.SonotaSonotaNiniTsumitateName, m_RiekikinData, m_usercontext)
         ''Ver.1.1.0追加 END
         '次期繰越：前B/Sの資本剰余金における供用資産の名称
-        txtSonotaJikiKurikoshiName.DBValue = Me.Item(ZaiKsConst.RiekiKomokuName.SonotaJikiKurikoshiName)
+        txtSonotaJikiKurikoshiName.DBValue = Me(ZaiKsConst.RiekiKomokuName.SonotaJikiKurikoshiName)
 
         '資本剰余金計算
         Calculate()
@@ -231,53 +231,53 @@ Partial Public Class frmZaiKsShihonJoyokin
     Friend Sub GetData()
         '集約データの取得
         '資本剰余金：項目名
-        Me.Item(ZaiKsConst.RiekiKomokuName.SonotaShihonJoyokinName) = txtSonotaShihonJoyokinName.DBValue
+        Me(ZaiKsConst.RiekiKomokuName.SonotaShihonJoyokinName) = txtSonotaShihonJoyokinName.DBValue
         '処分予定株式数（項目）
-        Me.Item(ZaiKsConst.RiekiKomokuName.SonotaBunshoNaiyo) = txtSonotaBunshoNaiyo.DBValue
+        Me(ZaiKsConst.RiekiKomokuName.SonotaBunshoNaiyo) = txtSonotaBunshoNaiyo.DBValue
 
         '項目データの取得
         '利益準備金：項目名
-        Me.Item(ZaiKsConst.RiekiKomokuName.SonotaRiekiJunbiName) = txtSonotaRiekiJunbiName.DBValue
+        Me(ZaiKsConst.RiekiKomokuName.SonotaRiekiJunbiName) = txtSonotaRiekiJunbiName.DBValue
         ' Each amount is stored under the key of its matching label item. Name and amount must
         ' use the same constant.
         KingakuValue(ZaiKsConst.RiekiKomokuName.SonotaRiekiJunbiName, m_RiekikinData, m_usercontext) = txtSonotaRiekiJunbiKingaku.DBValue
         '役員賞与：項目名
-        Me.Item(ZaiKsConst.RiekiKomokuName.SonotaYakuinShoyoName) = txtSonotaYakuinShoyoName.DBValue
+        Me(ZaiKsConst.RiekiKomokuName.SonotaYakuinShoyoName) = txtSonotaYakuinShoyoName.DBValue
         KingakuValue(ZaiKsConst.RiekiKomokuName.SonotaYakuinShoyoName, m_RiekikinData, m_usercontext) = txtSonotaYakuinShoyoKingaku.DBValue
         '新築積立金：項目名
-        Me.Item(ZaiKsConst.RiekiKomokuName.SonotaNiniTsumitateName) = txtSonotaNiniTsumitateName.DBValue
+        Me(ZaiKsConst.RiekiKomokuName.SonotaNiniTsumitateName) = txtSonotaNiniTsumitateName.DBValue
         KingakuValue(ZaiKsConst.RiekiKomokuName.SonotaNiniTsumitateName, m_RiekikinData, m_usercontext) = txtSonotaNiniTsumitateKingaku.DBValue
         '海外市場開拓準備金：項目名
-        Me.Item(ZaiKsConst.RiekiKomokuName.SonotaKaigaiToshiName) = txtSonotaKaigaiToshiName.DBValue
+        Me(ZaiKsConst.RiekiKomokuName.SonotaKaigaiToshiName) = txtSonotaKaigaiToshiName.DBValue
         KingakuValue(ZaiKsConst.RiekiKomokuName.SonotaKaigaiToshiName, m_RiekikinData, m_usercontext) = txtSonotaKaigaiToshiKingaku.DBValue
         '特定渇損失準備金：項目名
-        Me.Item(ZaiKsConst.RiekiKomokuName.SonotaTokuShokyakuName) = txtSonotaTokuShokyakuName.DBValue
+        Me(ZaiKsConst.RiekiKomokuName.SonotaTokuShokyakuName) = txtSonotaTokuShokyakuName.DBValue
         KingakuValue(ZaiKsConst.RiekiKomokuName.SonotaTokuShokyakuName, m_RiekikinData, m_usercontext) = txtSonotaTokuShokyakuKingaku.DBValue
         '固定資産圧縮積立金：項目名
-        Me.Item(ZaiKsConst.RiekiKomokuName.SonotaKoteiShisanName) = txtSonotaKoteiShisanName.DBValue
+        Me(ZaiKsConst.RiekiKomokuName.SonotaKoteiShisanName) = txtSonotaKoteiShisanName.DBValue
         KingakuValue(ZaiKsConst.RiekiKomokuName.SonotaKoteiShisanName, m_RiekikinData, m_usercontext) = txtSonotaKoteiShisanKingaku.DBValue
         '買換資産圧縮積立金：項目名
-        Me.Item(ZaiKsConst.RiekiKomokuName.SonotaKaikaeShisanName) = txtSonotaKaikaeShisanName.DBValue
+        Me(ZaiKsConst.RiekiKomokuName.SonotaKaikaeShisanName) = txtSonotaKaikaeShisanName.DBValue
         KingakuValue(ZaiKsConst.RiekiKomokuName.SonotaKaikaeShisanName, m_RiekikinData, m_usercontext) = txtSonotaKaikaeShisanKingaku.DBValue
         '厚縮記帳積立金：項目名
-        Me.Item(ZaiKsConst.RiekiKomokuName.SonotaAsshukuKanjoName) = txtSonotaAsshukuKanjoName.DBValue
+        Me(ZaiKsConst.RiekiKomokuName.SonotaAsshukuKanjoName) = txtSonotaAsshukuKanjoName.DBValue
         KingakuValue(ZaiKsConst.RiekiKomokuName.SonotaAsshukuKanjoName, m_RiekikinData, m_usercontext) = txtSonotaAsshukuKanjoKingaku.DBValue
         '配当準備金：項目名
-        Me.Item(ZaiKsConst.RiekiKomokuName.SonotaHaitoJunbiName) = txtSonotaHaitoJunbiName.DBValue
+        Me(ZaiKsConst.RiekiKomokuName.SonotaHaitoJunbiName) = txtSonotaHaitoJunbiName.DBValue
         KingakuValue(ZaiKsConst.RiekiKomokuName.SonotaHaitoJunbiName, m_RiekikinData, m_usercontext) = txtSonotaHaitoJunbiKingaku.DBValue
         '退職給付：項目名
-        Me.Item(ZaiKsConst.RiekiKomokuName.SonotaTaishokuKyufuName) = txtSonotaTaishokuKyufuName.DBValue
+        Me(ZaiKsConst.RiekiKomokuName.SonotaTaishokuKyufuName) = txtSonotaTaishokuKyufuName.DBValue
         KingakuValue(ZaiKsConst.RiekiKomokuName.SonotaTaishokuKyufuName, m_RiekikinData, m_usercontext) = txtSonotaTaishokuKyufuKingaku.DBValue
         ''Ver.1.1.0追加 START
         '別途積立金：項目名
-        Me.Item(ZaiKsConst.RiekiKomokuName.SonotaBettoTsumitateName) = txtSonotaBettoTsumitateName.DBValue
+        Me(ZaiKsConst.RiekiKomokuName.SonotaBettoTsumitateName) = txtSonotaBettoTsumitateName.DBValue
         KingakuValue(ZaiKsConst.RiekiKomokuName.SonotaBettoTsumitateName, m_RiekikinData, m_usercontext) = txtSonotaBettoTsumitateKingaku.DBValue
         '別途積立金以外の任意項目積立金：項目名
-        Me.Item(ZaiKsConst.RiekiKomokuName.SonotaSonotaNiniTsumitateName) = txtSonotaSonotaNiniTsumitateName.DBValue
+        Me(ZaiKsConst.RiekiKomokuName.SonotaSonotaNiniTsumitateName) = txtSonotaSonotaNiniTsumitateName.DBValue
         KingakuValue(ZaiKsConst.RiekiKomokuName.SonotaSonotaNiniTsumitateName, m_RiekikinData, m_usercontext) = txtSonotaSonotaNiniTsumitateKingaku.DBValue
         ''Ver.1.1.0追加 END
         '次期繰越：項目名
-        Me.Item(ZaiKsConst.RiekiKomokuName.SonotaJikiKurikoshiName) = txtSonotaJikiKurikoshiName.DBValue
+        Me(ZaiKsConst.RiekiKomokuName.SonotaJikiKurikoshiName) = txtSonotaJikiKurikoshiName.DBValue
 
     End Sub
 

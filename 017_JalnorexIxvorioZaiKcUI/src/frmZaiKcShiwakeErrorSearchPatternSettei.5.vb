@@ -277,8 +277,6 @@ Partial Public Class frmZaiKcShiwakeErrorSearchPatternSettei
         Me.uclToKashiKamokuHojo.Enabled = True
         Me.uclToKashiKamokuHojo.SetKamokuNaibuIDDBValue(-1)
         Me.uclToKashiKamokuHojo.SetHojoNaibuIDDBValue(-1)
-        '論理(貸方)
-        Me.optKashiRonriKbn0.Checked = True
 
         '決算書
         Me.optKessanShiwakeKbn0.Checked = True

@@ -508,15 +508,15 @@ Partial Public Class frmZaiSpChohyobetsuSettei
             ''業種区分「1.サービス業」の場合、「販管費の内訳等」の見出しを「損益計算書内訳」に変更する。ChohyoNumberが3,4の場合のみ。
             If Me.zaiBasicInfoTBL.M_ZaiBasicInfo(0).GyoshuKbn.Equals("1") Then
                 ' Only for GyoshuKbn "1", read from row 0 of M_ZaiBasicInfo, which must exist:
-                ' the HankanhiUchiwaketou heading becomes SonekikeisanUchiwake, for Komon1
-                ' only on report 3 and for Komon2 only on report 4. Names must match exactly.
+                ' the HankanhiUchiwaketou heading becomes SonekikeisanUchiwake, for Zaimu
+                ' only on report 3 and for SonotaSoshikiHoka only on report 4. Names must match exactly.
                 If possitionRow(Me.tabsIndex).HyoKbnName = HankanhiUchiwaketou Then
-                    If Me.UserContext.Komonsaki.Kubun = clsKomonsaki.enuKomonsaki.Komon1 Then
+                    If Me.UserContext.Komonsaki.Kubun = Framework.Data.KomonsakiKubun.Zaimu Then
                         Select Case Me.ChohyoNumber
                             Case 3
                                 Me.mstHyoKbnName.Tabs(Me.tabsIndex).Text = possitionRow(Me.tabsIndex).HyoKbn & "." & SonekikeisanUchiwake
                         End Select
-                    ElseIf Me.UserContext.Komonsaki.Kubun = clsKomonsaki.enuKomonsaki.Komon2 Then
+                    ElseIf Me.UserContext.Komonsaki.Kubun = Framework.Data.KomonsakiKubun.SonotaSoshikiHoka Then
                         Select Case Me.ChohyoNumber
                             Case 4
                                 Me.mstHyoKbnName.Tabs(Me.tabsIndex).Text = possitionRow(Me.tabsIndex).HyoKbn & "." & SonekikeisanUchiwake

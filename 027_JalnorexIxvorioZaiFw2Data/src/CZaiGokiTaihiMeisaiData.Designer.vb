@@ -605,7 +605,7 @@ Partial Public Class CZaiGokiTaihiMeisaiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiGokiTaihiMeisaiRow(ByVal Tsukisu As Integer, ByVal KasenKbn As String, ByVal HyoKbn As Integer, ByVal GyoRenban As Integer, ByVal GyoKbn As Integer, ByVal Kakko1 As String, ByVal Kakko2 As String, ByVal KamokuName As String, ByVal Kingaku1 As Decimal, ByVal Kingaku2 As Decimal, ByVal Kingaku3 As Decimal, ByVal Kingaku4 As Decimal, ByVal Kingaku5 As Decimal, ByVal Koseihi1 As String, ByVal Susei1 As String, ByVal Koseihi2 As String, ByVal Susei2 As String, ByVal Koseihi3 As String, ByVal Susei3 As String, ByVal Koseihi4 As String, ByVal Susei4 As String, ByVal Koseihi5 As String, ByVal Susei5 As String, ByVal ZenkiZogenKingaku As Decimal, ByVal ZenkiZogenHiritsu As Decimal, ByVal AmikakeKbn As String) As C_ZaiGokiTaihiMeisaiRow
+        Public Overloads Function AddC_ZaiGokiTaihiMeisaiRow(ByVal Tsukisu As Integer, ByVal KasenKbn As Integer, ByVal HyoKbn As Integer, ByVal GyoRenban As Integer, ByVal GyoKbn As String, ByVal Kakko1 As String, ByVal Kakko2 As String, ByVal KamokuName As String, ByVal Kingaku1 As Decimal, ByVal Kingaku2 As Decimal, ByVal Kingaku3 As Decimal, ByVal Kingaku4 As Decimal, ByVal Kingaku5 As Decimal, ByVal Koseihi1 As Decimal, ByVal Susei1 As Decimal, ByVal Koseihi2 As Decimal, ByVal Susei2 As Decimal, ByVal Koseihi3 As Decimal, ByVal Susei3 As Decimal, ByVal Koseihi4 As Decimal, ByVal Susei4 As Decimal, ByVal Koseihi5 As Decimal, ByVal Susei5 As Decimal, ByVal ZenkiZogenKingaku As Decimal, ByVal ZenkiZogenHiritsu As Decimal, ByVal AmikakeKbn As Integer) As C_ZaiGokiTaihiMeisaiRow
             Dim rowC_ZaiGokiTaihiMeisaiRow As C_ZaiGokiTaihiMeisaiRow = CType(Me.NewRow,C_ZaiGokiTaihiMeisaiRow)
             Dim columnValuesArray() As Object = New Object() {Tsukisu, KasenKbn, HyoKbn, GyoRenban, GyoKbn, Kakko1, Kakko2, KamokuName, Kingaku1, Kingaku2, Kingaku3, Kingaku4, Kingaku5, Koseihi1, Susei1, Koseihi2, Susei2, Koseihi3, Susei3, Koseihi4, Susei4, Koseihi5, Susei5, ZenkiZogenKingaku, ZenkiZogenHiritsu, AmikakeKbn}
             rowC_ZaiGokiTaihiMeisaiRow.ItemArray = columnValuesArray
@@ -663,13 +663,13 @@ Partial Public Class CZaiGokiTaihiMeisaiData
         Private Sub InitClass()
             Me.columnTsukisu = New Global.System.Data.DataColumn("Tsukisu", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsukisu)
-            Me.columnKasenKbn = New Global.System.Data.DataColumn("KasenKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKasenKbn = New Global.System.Data.DataColumn("KasenKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKasenKbn)
             Me.columnHyoKbn = New Global.System.Data.DataColumn("HyoKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHyoKbn)
             Me.columnGyoRenban = New Global.System.Data.DataColumn("GyoRenban", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGyoRenban)
-            Me.columnGyoKbn = New Global.System.Data.DataColumn("GyoKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGyoKbn = New Global.System.Data.DataColumn("GyoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGyoKbn)
             Me.columnKakko1 = New Global.System.Data.DataColumn("Kakko1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKakko1)
@@ -687,31 +687,31 @@ Partial Public Class CZaiGokiTaihiMeisaiData
             MyBase.Columns.Add(Me.columnKingaku4)
             Me.columnKingaku5 = New Global.System.Data.DataColumn("Kingaku5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKingaku5)
-            Me.columnKoseihi1 = New Global.System.Data.DataColumn("Koseihi1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKoseihi1 = New Global.System.Data.DataColumn("Koseihi1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKoseihi1)
-            Me.columnSusei1 = New Global.System.Data.DataColumn("Susei1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSusei1 = New Global.System.Data.DataColumn("Susei1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSusei1)
-            Me.columnKoseihi2 = New Global.System.Data.DataColumn("Koseihi2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKoseihi2 = New Global.System.Data.DataColumn("Koseihi2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKoseihi2)
-            Me.columnSusei2 = New Global.System.Data.DataColumn("Susei2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSusei2 = New Global.System.Data.DataColumn("Susei2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSusei2)
-            Me.columnKoseihi3 = New Global.System.Data.DataColumn("Koseihi3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKoseihi3 = New Global.System.Data.DataColumn("Koseihi3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKoseihi3)
-            Me.columnSusei3 = New Global.System.Data.DataColumn("Susei3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSusei3 = New Global.System.Data.DataColumn("Susei3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSusei3)
-            Me.columnKoseihi4 = New Global.System.Data.DataColumn("Koseihi4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKoseihi4 = New Global.System.Data.DataColumn("Koseihi4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKoseihi4)
-            Me.columnSusei4 = New Global.System.Data.DataColumn("Susei4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSusei4 = New Global.System.Data.DataColumn("Susei4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSusei4)
-            Me.columnKoseihi5 = New Global.System.Data.DataColumn("Koseihi5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKoseihi5 = New Global.System.Data.DataColumn("Koseihi5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKoseihi5)
-            Me.columnSusei5 = New Global.System.Data.DataColumn("Susei5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSusei5 = New Global.System.Data.DataColumn("Susei5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSusei5)
             Me.columnZenkiZogenKingaku = New Global.System.Data.DataColumn("ZenkiZogenKingaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenkiZogenKingaku)
             Me.columnZenkiZogenHiritsu = New Global.System.Data.DataColumn("ZenkiZogenHiritsu", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenkiZogenHiritsu)
-            Me.columnAmikakeKbn = New Global.System.Data.DataColumn("AmikakeKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAmikakeKbn = New Global.System.Data.DataColumn("AmikakeKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAmikakeKbn)
         End Sub
         
@@ -888,10 +888,10 @@ Partial Public Class CZaiGokiTaihiMeisaiData
             End Set
         End Property
         
-        Public Property KasenKbn() As String
+        Public Property KasenKbn() As Integer
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiGokiTaihiMeisai.KasenKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiGokiTaihiMeisai.KasenKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiGokiTaihiMeisai' にある列 'KasenKbn' の値は DBNull です。", e)
                 End Try
@@ -960,10 +960,10 @@ Partial Public Class CZaiGokiTaihiMeisaiData
             End Set
         End Property
         
-        Public Property GyoKbn() As Integer
+        Public Property GyoKbn() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiGokiTaihiMeisai.GyoKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiGokiTaihiMeisai.GyoKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiGokiTaihiMeisai' にある列 'GyoKbn' の値は DBNull です。", e)
                 End Try
@@ -1176,10 +1176,10 @@ Partial Public Class CZaiGokiTaihiMeisaiData
             End Set
         End Property
         
-        Public Property Koseihi1() As String
+        Public Property Koseihi1() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiGokiTaihiMeisai.Koseihi1Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiGokiTaihiMeisai.Koseihi1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiGokiTaihiMeisai' にある列 'Koseihi1' の値は DBNull です。", e)
                 End Try
@@ -1200,10 +1200,10 @@ Partial Public Class CZaiGokiTaihiMeisaiData
             End Set
         End Property
         
-        Public Property Susei1() As String
+        Public Property Susei1() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiGokiTaihiMeisai.Susei1Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiGokiTaihiMeisai.Susei1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiGokiTaihiMeisai' にある列 'Susei1' の値は DBNull です。", e)
                 End Try
@@ -1224,10 +1224,10 @@ Partial Public Class CZaiGokiTaihiMeisaiData
             End Set
         End Property
         
-        Public Property Koseihi2() As String
+        Public Property Koseihi2() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiGokiTaihiMeisai.Koseihi2Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiGokiTaihiMeisai.Koseihi2Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiGokiTaihiMeisai' にある列 'Koseihi2' の値は DBNull です。", e)
                 End Try
@@ -1248,10 +1248,10 @@ Partial Public Class CZaiGokiTaihiMeisaiData
             End Set
         End Property
         
-        Public Property Susei2() As String
+        Public Property Susei2() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiGokiTaihiMeisai.Susei2Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiGokiTaihiMeisai.Susei2Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiGokiTaihiMeisai' にある列 'Susei2' の値は DBNull です。", e)
                 End Try
@@ -1272,10 +1272,10 @@ Partial Public Class CZaiGokiTaihiMeisaiData
             End Set
         End Property
         
-        Public Property Koseihi3() As String
+        Public Property Koseihi3() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiGokiTaihiMeisai.Koseihi3Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiGokiTaihiMeisai.Koseihi3Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiGokiTaihiMeisai' にある列 'Koseihi3' の値は DBNull です。", e)
                 End Try
@@ -1296,10 +1296,10 @@ Partial Public Class CZaiGokiTaihiMeisaiData
             End Set
         End Property
         
-        Public Property Susei3() As String
+        Public Property Susei3() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiGokiTaihiMeisai.Susei3Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiGokiTaihiMeisai.Susei3Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiGokiTaihiMeisai' にある列 'Susei3' の値は DBNull です。", e)
                 End Try
@@ -1320,10 +1320,10 @@ Partial Public Class CZaiGokiTaihiMeisaiData
             End Set
         End Property
         
-        Public Property Koseihi4() As String
+        Public Property Koseihi4() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiGokiTaihiMeisai.Koseihi4Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiGokiTaihiMeisai.Koseihi4Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiGokiTaihiMeisai' にある列 'Koseihi4' の値は DBNull です。", e)
                 End Try
@@ -1344,10 +1344,10 @@ Partial Public Class CZaiGokiTaihiMeisaiData
             End Set
         End Property
         
-        Public Property Susei4() As String
+        Public Property Susei4() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiGokiTaihiMeisai.Susei4Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiGokiTaihiMeisai.Susei4Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiGokiTaihiMeisai' にある列 'Susei4' の値は DBNull です。", e)
                 End Try
@@ -1368,10 +1368,10 @@ Partial Public Class CZaiGokiTaihiMeisaiData
             End Set
         End Property
         
-        Public Property Koseihi5() As String
+        Public Property Koseihi5() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiGokiTaihiMeisai.Koseihi5Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiGokiTaihiMeisai.Koseihi5Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiGokiTaihiMeisai' にある列 'Koseihi5' の値は DBNull です。", e)
                 End Try
@@ -1392,10 +1392,10 @@ Partial Public Class CZaiGokiTaihiMeisaiData
             End Set
         End Property
         
-        Public Property Susei5() As String
+        Public Property Susei5() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiGokiTaihiMeisai.Susei5Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiGokiTaihiMeisai.Susei5Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiGokiTaihiMeisai' にある列 'Susei5' の値は DBNull です。", e)
                 End Try
@@ -1464,10 +1464,10 @@ Partial Public Class CZaiGokiTaihiMeisaiData
             End Set
         End Property
         
-        Public Property AmikakeKbn() As String
+        Public Property AmikakeKbn() As Integer
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiGokiTaihiMeisai.AmikakeKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiGokiTaihiMeisai.AmikakeKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiGokiTaihiMeisai' にある列 'AmikakeKbn' の値は DBNull です。", e)
                 End Try

@@ -303,6 +303,12 @@ Partial Public Class CZaiSharedImportDataListData
         
         Private columnUniqueKeyText As Global.System.Data.DataColumn
         
+        Private columnStatus As Global.System.Data.DataColumn
+        
+        Private columnUniqueKeyNumber As Global.System.Data.DataColumn
+        
+        Private columnUniqueKeySubNumber As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -459,6 +465,30 @@ Partial Public Class CZaiSharedImportDataListData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property StatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStatus
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UniqueKeyNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUniqueKeyNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UniqueKeySubNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUniqueKeySubNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -495,9 +525,9 @@ Partial Public Class CZaiSharedImportDataListData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiSharedImportDataListRow(ByVal ImageFilePath As String, ByVal ImageKey As String, ByVal FileName As String, ByVal UseImage As String, ByVal DataType As String, ByVal UniqueKey As String, ByVal IsAutoOCR As Boolean, ByVal DataTypeName As String, ByVal TradeDateWareki As String, ByVal TradeDate As Date, ByVal TradeName As String, ByVal AmauntOrCount As Integer, ByVal Unit As String, ByVal InvoiceNumber As String, ByVal UniqueKeyText As String) As C_ZaiSharedImportDataListRow
+        Public Overloads Function AddC_ZaiSharedImportDataListRow(ByVal ImageFilePath As String, ByVal ImageKey As String, ByVal FileName As String, ByVal UseImage As Integer, ByVal DataType As String, ByVal UniqueKey As String, ByVal IsAutoOCR As Boolean, ByVal DataTypeName As String, ByVal TradeDateWareki As String, ByVal TradeDate As Date, ByVal TradeName As String, ByVal AmauntOrCount As Integer, ByVal Unit As String, ByVal InvoiceNumber As String, ByVal UniqueKeyText As String, ByVal Status As String, ByVal UniqueKeyNumber As Integer, ByVal UniqueKeySubNumber As Integer) As C_ZaiSharedImportDataListRow
             Dim rowC_ZaiSharedImportDataListRow As C_ZaiSharedImportDataListRow = CType(Me.NewRow,C_ZaiSharedImportDataListRow)
-            Dim columnValuesArray() As Object = New Object() {ImageFilePath, ImageKey, FileName, UseImage, DataType, UniqueKey, IsAutoOCR, DataTypeName, TradeDateWareki, TradeDate, TradeName, AmauntOrCount, Unit, InvoiceNumber, UniqueKeyText}
+            Dim columnValuesArray() As Object = New Object() {ImageFilePath, ImageKey, FileName, UseImage, DataType, UniqueKey, IsAutoOCR, DataTypeName, TradeDateWareki, TradeDate, TradeName, AmauntOrCount, Unit, InvoiceNumber, UniqueKeyText, Status, UniqueKeyNumber, UniqueKeySubNumber}
             rowC_ZaiSharedImportDataListRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowC_ZaiSharedImportDataListRow)
             Return rowC_ZaiSharedImportDataListRow
@@ -541,6 +571,9 @@ Partial Public Class CZaiSharedImportDataListData
             Me.columnUnit = MyBase.Columns("Unit")
             Me.columnInvoiceNumber = MyBase.Columns("InvoiceNumber")
             Me.columnUniqueKeyText = MyBase.Columns("UniqueKeyText")
+            Me.columnStatus = MyBase.Columns("Status")
+            Me.columnUniqueKeyNumber = MyBase.Columns("UniqueKeyNumber")
+            Me.columnUniqueKeySubNumber = MyBase.Columns("UniqueKeySubNumber")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -552,7 +585,7 @@ Partial Public Class CZaiSharedImportDataListData
             MyBase.Columns.Add(Me.columnImageKey)
             Me.columnFileName = New Global.System.Data.DataColumn("FileName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFileName)
-            Me.columnUseImage = New Global.System.Data.DataColumn("UseImage", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUseImage = New Global.System.Data.DataColumn("UseImage", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUseImage)
             Me.columnDataType = New Global.System.Data.DataColumn("DataType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDataType)
@@ -576,6 +609,12 @@ Partial Public Class CZaiSharedImportDataListData
             MyBase.Columns.Add(Me.columnInvoiceNumber)
             Me.columnUniqueKeyText = New Global.System.Data.DataColumn("UniqueKeyText", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUniqueKeyText)
+            Me.columnStatus = New Global.System.Data.DataColumn("Status", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStatus)
+            Me.columnUniqueKeyNumber = New Global.System.Data.DataColumn("UniqueKeyNumber", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUniqueKeyNumber)
+            Me.columnUniqueKeySubNumber = New Global.System.Data.DataColumn("UniqueKeySubNumber", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUniqueKeySubNumber)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnUniqueKey}, true))
             Me.columnUniqueKey.AllowDBNull = false
         End Sub
@@ -801,10 +840,10 @@ Partial Public Class CZaiSharedImportDataListData
             End Set
         End Property
         
-        Public Property UseImage() As String
+        Public Property UseImage() As Integer
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiSharedImportDataList.UseImageColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiSharedImportDataList.UseImageColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiSharedImportDataList' にある列 'UseImage' の値は DBNull です。", e)
                 End Try
@@ -1076,6 +1115,78 @@ Partial Public Class CZaiSharedImportDataListData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NStatus() As Object
+            Get
+                Return Me(Me.tableC_ZaiSharedImportDataList.StatusColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiSharedImportDataList.StatusColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Status() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiSharedImportDataList.StatusColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiSharedImportDataList' にある列 'Status' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiSharedImportDataList.StatusColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NUniqueKeyNumber() As Object
+            Get
+                Return Me(Me.tableC_ZaiSharedImportDataList.UniqueKeyNumberColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiSharedImportDataList.UniqueKeyNumberColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property UniqueKeyNumber() As Integer
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiSharedImportDataList.UniqueKeyNumberColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiSharedImportDataList' にある列 'UniqueKeyNumber' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiSharedImportDataList.UniqueKeyNumberColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NUniqueKeySubNumber() As Object
+            Get
+                Return Me(Me.tableC_ZaiSharedImportDataList.UniqueKeySubNumberColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiSharedImportDataList.UniqueKeySubNumberColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property UniqueKeySubNumber() As Integer
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiSharedImportDataList.UniqueKeySubNumberColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiSharedImportDataList' にある列 'UniqueKeySubNumber' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiSharedImportDataList.UniqueKeySubNumberColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsImageFilePathNull() As Boolean
             Return Me.IsNull(Me.tableC_ZaiSharedImportDataList.ImageFilePathColumn.ColumnName)
         End Function
@@ -1240,6 +1351,42 @@ Partial Public Class CZaiSharedImportDataListData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetUniqueKeyTextNull()
             Me(Me.tableC_ZaiSharedImportDataList.UniqueKeyTextColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsStatusNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiSharedImportDataList.StatusColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetStatusNull()
+            Me(Me.tableC_ZaiSharedImportDataList.StatusColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsUniqueKeyNumberNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiSharedImportDataList.UniqueKeyNumberColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetUniqueKeyNumberNull()
+            Me(Me.tableC_ZaiSharedImportDataList.UniqueKeyNumberColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsUniqueKeySubNumberNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiSharedImportDataList.UniqueKeySubNumberColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetUniqueKeySubNumberNull()
+            Me(Me.tableC_ZaiSharedImportDataList.UniqueKeySubNumberColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

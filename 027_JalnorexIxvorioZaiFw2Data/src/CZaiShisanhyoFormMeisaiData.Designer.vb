@@ -525,7 +525,7 @@ Partial Public Class CZaiShisanhyoFormMeisaiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiShisanhyoFormMeisaiRow(ByVal HyoKbn As Integer, ByVal GyoRenban As Integer, ByVal KamokuName As String, ByVal KamokuCode As Integer, ByVal ZengetsuZandaka As Decimal, ByVal KarikataHasseiGaku As Decimal, ByVal KashikataHasseiGaku As Decimal, ByVal TougetsuZandaka As Decimal, ByVal Kouseihi As String, ByVal ShosaiFugoKbn As String, ByVal KomonsakiNumberOutputKbn As Boolean, ByVal ShisanhyoRedKouseihiKbn As Boolean, ByVal JimushoNameOutputKbn As Boolean, ByVal GyoKbn As Integer, ByVal InyoKamokuNaibuID As Integer, ByVal KamokuHyojiName As String, ByVal OutputKbn As String, ByVal TogetsuZandaka As Decimal) As C_ZaiShisanhyoFormMeisaiRow
+        Public Overloads Function AddC_ZaiShisanhyoFormMeisaiRow(ByVal HyoKbn As Integer, ByVal GyoRenban As Integer, ByVal KamokuName As String, ByVal KamokuCode As Integer, ByVal ZengetsuZandaka As Decimal, ByVal KarikataHasseiGaku As Decimal, ByVal KashikataHasseiGaku As Decimal, ByVal TougetsuZandaka As Decimal, ByVal Kouseihi As Decimal, ByVal ShosaiFugoKbn As String, ByVal KomonsakiNumberOutputKbn As Boolean, ByVal ShisanhyoRedKouseihiKbn As Boolean, ByVal JimushoNameOutputKbn As Boolean, ByVal GyoKbn As Integer, ByVal InyoKamokuNaibuID As Integer, ByVal KamokuHyojiName As String, ByVal OutputKbn As String, ByVal TogetsuZandaka As Decimal) As C_ZaiShisanhyoFormMeisaiRow
             Dim rowC_ZaiShisanhyoFormMeisaiRow As C_ZaiShisanhyoFormMeisaiRow = CType(Me.NewRow,C_ZaiShisanhyoFormMeisaiRow)
             Dim columnValuesArray() As Object = New Object() {HyoKbn, GyoRenban, KamokuName, KamokuCode, ZengetsuZandaka, KarikataHasseiGaku, KashikataHasseiGaku, TougetsuZandaka, Kouseihi, ShosaiFugoKbn, KomonsakiNumberOutputKbn, ShisanhyoRedKouseihiKbn, JimushoNameOutputKbn, GyoKbn, InyoKamokuNaibuID, KamokuHyojiName, OutputKbn, TogetsuZandaka}
             rowC_ZaiShisanhyoFormMeisaiRow.ItemArray = columnValuesArray
@@ -589,7 +589,7 @@ Partial Public Class CZaiShisanhyoFormMeisaiData
             MyBase.Columns.Add(Me.columnKashikataHasseiGaku)
             Me.columnTougetsuZandaka = New Global.System.Data.DataColumn("TougetsuZandaka", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTougetsuZandaka)
-            Me.columnKouseihi = New Global.System.Data.DataColumn("Kouseihi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKouseihi = New Global.System.Data.DataColumn("Kouseihi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKouseihi)
             Me.columnShosaiFugoKbn = New Global.System.Data.DataColumn("ShosaiFugoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShosaiFugoKbn)
@@ -952,10 +952,10 @@ Partial Public Class CZaiShisanhyoFormMeisaiData
             End Set
         End Property
         
-        Public Property Kouseihi() As String
+        Public Property Kouseihi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShisanhyoFormMeisai.KouseihiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiShisanhyoFormMeisai.KouseihiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShisanhyoFormMeisai' にある列 'Kouseihi' の値は DBNull です。", e)
                 End Try

@@ -67,6 +67,20 @@ Public Class ZaiFw2Const
             Lock = 3
             ''' <summary>通常 (no status: the control's default, the same as None)</summary>
             Normal = 0
+            ''' <summary>済み・再解析可能 (processed and may be analysed again: the same as Reparseable)</summary>
+            Already_Reparseable = 2
+            ''' <summary>他占有 (locked: the same as Lock, which the thumbnail form sets and the tile shows as its lock mark)</summary>
+            Occupancy = 3
+            ''' <summary>解析済みの画像 (an image the client's journal extension already holds)</summary>
+            Analysis = 4
+            ''' <summary>回転 (a rotated image, ImageType 3/4: analysed again)</summary>
+            Kaiten = 5
+            ''' <summary>新規取込 (newly taken in: treated as None)</summary>
+            NewImplant = 6
+            ''' <summary>対象外 (not analysed)</summary>
+            NonTarget = 7
+            ''' <summary>証憑ファイル (a voucher file)</summary>
+            VoucherFile = 8
         End Enum
 
     End Class

@@ -45,4 +45,8 @@ Public Class ZaiFw2FintechAnalysisInstructData
     ''' 解析中画面から呼ばれた場合True
     ''' </summary>
     Public Property IsReparse As Boolean
+    ''' <summary>
+    ''' 実行中の解析コマンド数
+    ''' </summary>
+    Public Property CommandRunningCount As Integer
 End Class

@@ -57,6 +57,20 @@ Public Class ZaiFw2ShiwakeListInputImportResultData
         ''' <summary>取込で例外・エラー</summary>
         Errored = AbnormalEnd
         Fail = AbnormalEnd
+        ''' <summary>取込成功・完了 (the import screens' names for Success)</summary>
+        ImportSuccess = NormalEndAndFinish
+        IsImportFinish = NormalEndAndFinish
+        SuccessAndClose = NormalEndAndFinish
+        ''' <summary>取込後に画面で続行 (the same as Cancel)</summary>
+        OK = NormalEndAndContinue
+        ''' <summary>取込対象がすべて取込済み</summary>
+        ImportAlreadyAllRow = 3
+        ''' <summary>伝票チェックでエラー（取込せず画面へ戻る）</summary>
+        Error_CAlertDenpyoData_CheckDensanReturn = 4
+        ''' <summary>登録による入力</summary>
+        InputByRegister = 5
+        ''' <summary>何もしない（保存・終了・再読込なし）</summary>
+        DoNothing = 6
     End Enum
 
     ''' <summary>

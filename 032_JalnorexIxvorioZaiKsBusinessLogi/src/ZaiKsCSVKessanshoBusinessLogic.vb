@@ -201,14 +201,14 @@ Public Class ZaiKsCSVKessanshoBusinessLogic
                 If header.TypeList.ContainsKey(strType) AndAlso header.TypeList(strType) IsNot Nothing AndAlso header.TypeList(strType).Length <> 0 Then
                     ' 見出し行の非表示行を追加
                     If strBul.Length = 0 Then
-                        strBul.AppendLine(String.Format("A,{0},,,", strType))
+                        strBul.Append(String.Format("A,{0},,,", strType)).Append(vbCrLf)
                         ' The client name is widened to full-width and cut to its first 50
                         ' characters.
-                        strBul.AppendLine(String.Format("B,{0},,,", Mid(StrConv(header.KomonsakiName, VbStrConv.Wide), 1, 50)))
-                        strBul.AppendLine(String.Format("C1,{0},,,", header.FromJigyoNendo))
-                        strBul.AppendLine(String.Format("C2,{0},,,", header.ToJigyoNendo))
+                        strBul.Append(String.Format("B,{0},,,", Mid(StrConv(header.KomonsakiName, VbStrConv.Wide), 1, 50))).Append(vbCrLf)
+                        strBul.Append(String.Format("C1,{0},,,", header.FromJigyoNendo)).Append(vbCrLf)
+                        strBul.Append(String.Format("C2,{0},,,", header.ToJigyoNendo)).Append(vbCrLf)
                     Else
-                        strBul.AppendLine(String.Format("A,{0},,,", strType))
+                        strBul.Append(String.Format("A,{0},,,", strType)).Append(vbCrLf)
                     End If
 
                     ' 内容を追加
@@ -548,7 +548,7 @@ Public Class ZaiKsCSVKessanshoBusinessLogic
                     End If
 
                     ' 表部の一時保存を行う
-                    steam.AppendLine(String.Join(",", getDataLine))
+                    steam.Append(String.Join(",", getDataLine)).Append(vbCrLf)
                     state += 1
             End Select
 

@@ -25,7 +25,7 @@ Partial Public Class frmZaiGtHojoMotochoOutput
     Private ReadOnly Property KiKbn() As Fw.Data.ZaiFwConst.KiKbn
         Get
             If optOutputKbn0.Checked Then
-                Return ZaiFwConst.KiKbn.Zenki
+                Return ZaiFwConst.KiKbn.Toki
             ElseIf optOutputKbn1.Checked Then
                 Return ZaiFwConst.KiKbn.Kouki
             Else

@@ -317,11 +317,11 @@ Partial Public Class frmZaiGtHojoMotochoOutput
             mIndex = Me.IndexOfKamokuHojoCode(mCurrentCtrl)
 
             ' 表示名称設定
-            If 0 < Me.uclShoriKamokuCode(mIndex).GetHojoNaibuID Then
-                Me.TxtHyojiName(mIndex).Text = Me.uclShoriKamokuCode(mIndex).GetHojoName
+            If 0 < Me.UclKamokuHojoCode(mIndex).GetHojoNaibuID Then
+                Me.TxtHyojiName(mIndex).Text = Me.UclKamokuHojoCode(mIndex).GetHojoName
 
             Else
-                Me.TxtHyojiName(mIndex).Text = Me.uclShoriKamokuCode(mIndex).GetKamokuName
+                Me.TxtHyojiName(mIndex).Text = Me.UclKamokuHojoCode(mIndex).GetKamokuName
 
             End If
 
@@ -518,13 +518,13 @@ Partial Public Class frmZaiGtHojoMotochoOutput
             mIndex = Me.IndexOfKamokuHojoCode(mCtrl)
 
             ' 表示名称設定
-            If 0 < Me.uclShoriKamokuCode(mIndex).GetHojoNaibuID Then
+            If 0 < Me.UclKamokuHojoCode(mIndex).GetHojoNaibuID Then
                 ' A sub-account ID above 0 means a sub-account is chosen, so its name is shown.
                 ' Otherwise, for 0 or -1, the account name is shown.
-                Me.TxtHyojiName(mIndex).Text = Me.uclShoriKamokuCode(mIndex).GetHojoName
+                Me.TxtHyojiName(mIndex).Text = Me.UclKamokuHojoCode(mIndex).GetHojoName
 
             Else
-                Me.TxtHyojiName(mIndex).Text = Me.uclShoriKamokuCode(mIndex).GetKamokuName
+                Me.TxtHyojiName(mIndex).Text = Me.UclKamokuHojoCode(mIndex).GetKamokuName
 
             End If
 
@@ -582,7 +582,7 @@ Partial Public Class frmZaiGtHojoMotochoOutput
             mIndex = Me.IndexOfKamokuCode(mCtrl)
 
             ' 表示名称設定
-            Me.TxtHyojiName(mIndex).Text = Me.uclShoriKamokuCode(mIndex).GetKamokuName
+            Me.TxtHyojiName(mIndex).Text = Me.UclKamokuHojoCode(mIndex).GetKamokuName
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage( _
@@ -613,7 +613,7 @@ Partial Public Class frmZaiGtHojoMotochoOutput
             mIndex = Me.IndexOfKamokuHojoCode(mCurrentCtrl)
 
             ' 表示名称設定
-            Me.TxtHyojiName(mIndex).Text = Me.uclShoriKamokuCode(mIndex).GetKamokuName
+            Me.TxtHyojiName(mIndex).Text = Me.UclKamokuHojoCode(mIndex).GetKamokuName
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage( _

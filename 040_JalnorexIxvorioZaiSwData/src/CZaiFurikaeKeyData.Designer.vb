@@ -425,8 +425,8 @@ Partial Public Class CZaiFurikaeKeyData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByDenpyoNumberKessanKbnDenpyoDate(ByVal DenpyoNumber As Integer, ByVal KessanKbn As String, ByVal DenpyoDate As Date) As C_ZaiFurikaeKeyRow
-            Return CType(Me.Rows.Find(New Object() {DenpyoNumber, KessanKbn, DenpyoDate}),C_ZaiFurikaeKeyRow)
+        Public Function FindByDenpyoNumberDenpyoDateKessanKbn(ByVal DenpyoNumber As Integer, ByVal DenpyoDate As Date, ByVal KessanKbn As String) As C_ZaiFurikaeKeyRow
+            Return CType(Me.Rows.Find(New Object() {DenpyoNumber, DenpyoDate, KessanKbn}),C_ZaiFurikaeKeyRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -472,10 +472,10 @@ Partial Public Class CZaiFurikaeKeyData
             MyBase.Columns.Add(Me.columnDenpyoDay)
             Me.columnTsukisu = New Global.System.Data.DataColumn("Tsukisu", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsukisu)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnDenpyoNumber, Me.columnKessanKbn, Me.columnDenpyoDate}, true))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnDenpyoNumber, Me.columnDenpyoDate, Me.columnKessanKbn}, true))
             Me.columnDenpyoNumber.AllowDBNull = false
-            Me.columnKessanKbn.AllowDBNull = false
             Me.columnDenpyoDate.AllowDBNull = false
+            Me.columnKessanKbn.AllowDBNull = false
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

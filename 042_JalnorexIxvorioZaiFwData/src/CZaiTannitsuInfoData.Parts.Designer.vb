@@ -429,6 +429,60 @@ Partial Public Class CZaiTannitsuInfoData
         
         Private columnLastUpdateTime As Global.System.Data.DataColumn
         
+        Private columnKikanFrom As Global.System.Data.DataColumn
+        
+        Private columnKikanTo As Global.System.Data.DataColumn
+        
+        Private columnBumonCD As Global.System.Data.DataColumn
+        
+        Private columnTantoushaCD As Global.System.Data.DataColumn
+        
+        Private columnKanjoKamokuCD As Global.System.Data.DataColumn
+        
+        Private columnHojoKamokuCD As Global.System.Data.DataColumn
+        
+        Private columnBaraiUkeTorihikisakiCD As Global.System.Data.DataColumn
+        
+        Private columnKazei As Global.System.Data.DataColumn
+        
+        Private columnZeikbnCD As Global.System.Data.DataColumn
+        
+        Private columnIsGaika As Global.System.Data.DataColumn
+        
+        Private columnGaikaCurrCD As Global.System.Data.DataColumn
+        
+        Private columnGaikaRate As Global.System.Data.DataColumn
+        
+        Private columnGaikaTeiseiKanjoKamokuCD As Global.System.Data.DataColumn
+        
+        Private columnGaikaTeiseiHojoKamokuCD As Global.System.Data.DataColumn
+        
+        Private columnGaikaTeiseiKomokuCD As Global.System.Data.DataColumn
+        
+        Private columnZeiritsu As Global.System.Data.DataColumn
+        
+        Private columnKanjoKamokuEda As Global.System.Data.DataColumn
+        
+        Private columnHojoKamokuEda As Global.System.Data.DataColumn
+        
+        Private columnBaraiUkeTorihikisakiEda As Global.System.Data.DataColumn
+        
+        Private columnKomokuKamokuList As Global.System.Data.DataColumn
+        
+        Private columnKomokuList As Global.System.Data.DataColumn
+        
+        Private columnHasPublicCd_Project As Global.System.Data.DataColumn
+        
+        Private columnPublicCd_Project As Global.System.Data.DataColumn
+        
+        Private columnInputKey As Global.System.Data.DataColumn
+        
+        Private columnKariTorihikiKbnNaibuID As Global.System.Data.DataColumn
+        
+        Private columnKashiTorihikiKbnNaibuID As Global.System.Data.DataColumn
+        
+        Private columnChildDataNumber As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -436,7 +490,67 @@ Partial Public Class CZaiTannitsuInfoData
             Me.TableName = "C_ZaiTannitsuInfo"
             Me.BeginInit
             Me.InitClass
+            Me.InitClassRest
             Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClassRest()
+            Me.columnKikanFrom = New Global.System.Data.DataColumn("KikanFrom", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKikanFrom)
+            Me.columnKikanTo = New Global.System.Data.DataColumn("KikanTo", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKikanTo)
+            Me.columnBumonCD = New Global.System.Data.DataColumn("BumonCD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBumonCD)
+            Me.columnTantoushaCD = New Global.System.Data.DataColumn("TantoushaCD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTantoushaCD)
+            Me.columnKanjoKamokuCD = New Global.System.Data.DataColumn("KanjoKamokuCD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKanjoKamokuCD)
+            Me.columnHojoKamokuCD = New Global.System.Data.DataColumn("HojoKamokuCD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHojoKamokuCD)
+            Me.columnBaraiUkeTorihikisakiCD = New Global.System.Data.DataColumn("BaraiUkeTorihikisakiCD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBaraiUkeTorihikisakiCD)
+            Me.columnKazei = New Global.System.Data.DataColumn("Kazei", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKazei)
+            Me.columnZeikbnCD = New Global.System.Data.DataColumn("ZeikbnCD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZeikbnCD)
+            Me.columnIsGaika = New Global.System.Data.DataColumn("IsGaika", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsGaika)
+            Me.columnGaikaCurrCD = New Global.System.Data.DataColumn("GaikaCurrCD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGaikaCurrCD)
+            Me.columnGaikaRate = New Global.System.Data.DataColumn("GaikaRate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGaikaRate)
+            Me.columnGaikaTeiseiKanjoKamokuCD = New Global.System.Data.DataColumn("GaikaTeiseiKanjoKamokuCD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGaikaTeiseiKanjoKamokuCD)
+            Me.columnGaikaTeiseiHojoKamokuCD = New Global.System.Data.DataColumn("GaikaTeiseiHojoKamokuCD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGaikaTeiseiHojoKamokuCD)
+            Me.columnGaikaTeiseiKomokuCD = New Global.System.Data.DataColumn("GaikaTeiseiKomokuCD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGaikaTeiseiKomokuCD)
+            Me.columnZeiritsu = New Global.System.Data.DataColumn("Zeiritsu", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZeiritsu)
+            Me.columnKanjoKamokuEda = New Global.System.Data.DataColumn("KanjoKamokuEda", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKanjoKamokuEda)
+            Me.columnHojoKamokuEda = New Global.System.Data.DataColumn("HojoKamokuEda", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHojoKamokuEda)
+            Me.columnBaraiUkeTorihikisakiEda = New Global.System.Data.DataColumn("BaraiUkeTorihikisakiEda", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBaraiUkeTorihikisakiEda)
+            Me.columnKomokuKamokuList = New Global.System.Data.DataColumn("KomokuKamokuList", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKomokuKamokuList)
+            Me.columnKomokuList = New Global.System.Data.DataColumn("KomokuList", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKomokuList)
+            Me.columnHasPublicCd_Project = New Global.System.Data.DataColumn("HasPublicCd_Project", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHasPublicCd_Project)
+            Me.columnPublicCd_Project = New Global.System.Data.DataColumn("PublicCd_Project", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPublicCd_Project)
+            Me.columnInputKey = New Global.System.Data.DataColumn("InputKey", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInputKey)
+            Me.columnKariTorihikiKbnNaibuID = New Global.System.Data.DataColumn("KariTorihikiKbnNaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKariTorihikiKbnNaibuID)
+            Me.columnKashiTorihikiKbnNaibuID = New Global.System.Data.DataColumn("KashiTorihikiKbnNaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKashiTorihikiKbnNaibuID)
+            Me.columnChildDataNumber = New Global.System.Data.DataColumn("ChildDataNumber", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChildDataNumber)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1089,6 +1203,222 @@ Partial Public Class CZaiTannitsuInfoData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KikanFromColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKikanFrom
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KikanToColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKikanTo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property BumonCDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBumonCD
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TantoushaCDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTantoushaCD
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KanjoKamokuCDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKanjoKamokuCD
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HojoKamokuCDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHojoKamokuCD
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property BaraiUkeTorihikisakiCDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBaraiUkeTorihikisakiCD
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KazeiColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKazei
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ZeikbnCDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZeikbnCD
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property IsGaikaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIsGaika
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property GaikaCurrCDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGaikaCurrCD
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property GaikaRateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGaikaRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property GaikaTeiseiKanjoKamokuCDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGaikaTeiseiKanjoKamokuCD
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property GaikaTeiseiHojoKamokuCDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGaikaTeiseiHojoKamokuCD
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property GaikaTeiseiKomokuCDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGaikaTeiseiKomokuCD
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ZeiritsuColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZeiritsu
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KanjoKamokuEdaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKanjoKamokuEda
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HojoKamokuEdaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHojoKamokuEda
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property BaraiUkeTorihikisakiEdaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBaraiUkeTorihikisakiEda
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KomokuKamokuListColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKomokuKamokuList
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KomokuListColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKomokuList
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HasPublicCd_ProjectColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHasPublicCd_Project
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PublicCd_ProjectColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPublicCd_Project
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property InputKeyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInputKey
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KariTorihikiKbnNaibuIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKariTorihikiKbnNaibuID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KashiTorihikiKbnNaibuIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKashiTorihikiKbnNaibuID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ChildDataNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnChildDataNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -1125,9 +1455,9 @@ Partial Public Class CZaiTannitsuInfoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiTannitsuInfoRow(ByVal TanitsuUIKanriID As Integer, ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal DenpyoKanriNumber As Integer, ByVal SerialNumber As Integer, ByVal DeleteKbn As Boolean, ByVal DeleteKbnName As String, ByVal KessanKbn As String, ByVal KessanKbnName As String, ByVal NaibuTorihikiKbn As Boolean, ByVal InputSortNumber As Integer, ByVal DenpyoNumber As Integer, ByVal Tsukisu As Integer, ByVal DenpyoYear As Integer, ByVal DenpyoMonth As Integer, ByVal DenpyoDay As Integer, ByVal DenpyoDate As Date, ByVal KariKamokuNaibuID As Integer, ByVal KariHojoNaibuID As Integer, ByVal KariBumonNaibuID As Integer, ByVal KariKamokuCode As Integer, ByVal KariHojoCode As String, ByVal KariBumonCode As String, ByVal KariInputKbn As String, ByVal KariZeiritsuKbn As String, ByVal KariKazeiKbn As Integer, ByVal KariSeikyuKbn As String, ByVal KariKamokuName As String, ByVal KariHojoName As String, ByVal KariInputKbnName As String, ByVal KariZeiritsuKbnName As String, ByVal KariKazeiKbnName As String, ByVal KariSeikyuKbnCode As Integer, ByVal KariSeikyuKbnName As String, ByVal KariHasseigaku As Decimal, ByVal KariKariUkeShohizei As Decimal, ByVal KariKariBaraiShohizei As Decimal, ByVal KashiKamokuNaibuID As Integer, ByVal KashiHojoNaibuID As Integer, ByVal KashiBumonNaibuID As Integer, ByVal KashiKamokuCode As Integer, ByVal KashiHojoCode As String, ByVal KashiBumonCode As String, ByVal KashiInputKbn As String, ByVal KashiZeiritsuKbn As String, ByVal KashiKazeiKbn As Integer, ByVal KashiSeikyuKbn As String, ByVal KashiKamokuName As String, ByVal KashiHojoName As String, ByVal KashiInputKbnName As String, ByVal KashiZeiritsuKbnName As String, ByVal KashiKazeiKbnName As String, ByVal KashiSeikyuKbnCode As Integer, ByVal KashiSeikyuKbnName As String, ByVal KashiHasseigaku As Decimal, ByVal KashiKariUkeShohizei As Decimal, ByVal KashiKariBaraiShohizei As Decimal, ByVal ShohizeiTorihikiKbn As String, ByVal ShohizeiKingaku As Decimal, ByVal Kingaku As Decimal, ByVal Tekiyo As String, ByVal KakuninMarkNaibuID As Integer, ByVal KakuninMarkName As String, ByVal ActionKbn As String, ByVal FusenDeleteKbn As Boolean, ByVal FusenTitle As String, ByVal FusenText As String, ByVal FusenColorKbn As String, ByVal InputStyleKbn As String, ByVal ModeKbn As String, ByVal SakuseiKbn As String, ByVal KoshinKbn As String, ByVal TokureiName As String, ByVal IsZeigakuOverWrite As Boolean, ByVal IsZeigakuDenpyoOmit As Boolean, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As C_ZaiTannitsuInfoRow
+        Public Overloads Function AddC_ZaiTannitsuInfoRow(ByVal TanitsuUIKanriID As Integer, ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal DenpyoKanriNumber As Integer, ByVal SerialNumber As Integer, ByVal DeleteKbn As Boolean, ByVal DeleteKbnName As String, ByVal KessanKbn As String, ByVal KessanKbnName As String, ByVal NaibuTorihikiKbn As Boolean, ByVal InputSortNumber As Integer, ByVal DenpyoNumber As Integer, ByVal Tsukisu As Integer, ByVal DenpyoYear As Integer, ByVal DenpyoMonth As Integer, ByVal DenpyoDay As Integer, ByVal DenpyoDate As Date, ByVal KariKamokuNaibuID As Integer, ByVal KariHojoNaibuID As Integer, ByVal KariBumonNaibuID As Integer, ByVal KariKamokuCode As Integer, ByVal KariHojoCode As String, ByVal KariBumonCode As String, ByVal KariInputKbn As String, ByVal KariZeiritsuKbn As String, ByVal KariKazeiKbn As Integer, ByVal KariSeikyuKbn As String, ByVal KariKamokuName As String, ByVal KariHojoName As String, ByVal KariInputKbnName As String, ByVal KariZeiritsuKbnName As String, ByVal KariKazeiKbnName As String, ByVal KariSeikyuKbnCode As Integer, ByVal KariSeikyuKbnName As String, ByVal KariHasseigaku As Decimal, ByVal KariKariUkeShohizei As Decimal, ByVal KariKariBaraiShohizei As Decimal, ByVal KashiKamokuNaibuID As Integer, ByVal KashiHojoNaibuID As Integer, ByVal KashiBumonNaibuID As Integer, ByVal KashiKamokuCode As Integer, ByVal KashiHojoCode As String, ByVal KashiBumonCode As String, ByVal KashiInputKbn As String, ByVal KashiZeiritsuKbn As String, ByVal KashiKazeiKbn As Integer, ByVal KashiSeikyuKbn As String, ByVal KashiKamokuName As String, ByVal KashiHojoName As String, ByVal KashiInputKbnName As String, ByVal KashiZeiritsuKbnName As String, ByVal KashiKazeiKbnName As String, ByVal KashiSeikyuKbnCode As Integer, ByVal KashiSeikyuKbnName As String, ByVal KashiHasseigaku As Decimal, ByVal KashiKariUkeShohizei As Decimal, ByVal KashiKariBaraiShohizei As Decimal, ByVal ShohizeiTorihikiKbn As String, ByVal ShohizeiKingaku As Decimal, ByVal Kingaku As Decimal, ByVal Tekiyo As String, ByVal KakuninMarkNaibuID As Integer, ByVal KakuninMarkName As String, ByVal ActionKbn As String, ByVal FusenDeleteKbn As Boolean, ByVal FusenTitle As String, ByVal FusenText As String, ByVal FusenColorKbn As String, ByVal InputStyleKbn As String, ByVal ModeKbn As String, ByVal SakuseiKbn As String, ByVal KoshinKbn As String, ByVal TokureiName As String, ByVal IsZeigakuOverWrite As Boolean, ByVal IsZeigakuDenpyoOmit As Boolean, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date, ByVal KikanFrom As Date, ByVal KikanTo As Date, ByVal BumonCD As String, ByVal TantoushaCD As String, ByVal KanjoKamokuCD As String, ByVal HojoKamokuCD As String, ByVal BaraiUkeTorihikisakiCD As String, ByVal Kazei As String, ByVal ZeikbnCD As String, ByVal IsGaika As Boolean, ByVal GaikaCurrCD As String, ByVal GaikaRate As Decimal, ByVal GaikaTeiseiKanjoKamokuCD As String, ByVal GaikaTeiseiHojoKamokuCD As String, ByVal GaikaTeiseiKomokuCD As String, ByVal Zeiritsu As String, ByVal KanjoKamokuEda As String, ByVal HojoKamokuEda As String, ByVal BaraiUkeTorihikisakiEda As String, ByVal KomokuKamokuList As String, ByVal KomokuList As String, ByVal HasPublicCd_Project As Boolean, ByVal PublicCd_Project As String, ByVal InputKey As String, ByVal KariTorihikiKbnNaibuID As Integer, ByVal KashiTorihikiKbnNaibuID As Integer, ByVal ChildDataNumber As Integer) As C_ZaiTannitsuInfoRow
             Dim rowC_ZaiTannitsuInfoRow As C_ZaiTannitsuInfoRow = CType(Me.NewRow,C_ZaiTannitsuInfoRow)
-            Dim columnValuesArray() As Object = New Object() {TanitsuUIKanriID, JimushoID, NaibuID, DenpyoKanriNumber, SerialNumber, DeleteKbn, DeleteKbnName, KessanKbn, KessanKbnName, NaibuTorihikiKbn, InputSortNumber, DenpyoNumber, Tsukisu, DenpyoYear, DenpyoMonth, DenpyoDay, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariBumonNaibuID, KariKamokuCode, KariHojoCode, KariBumonCode, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, KariKamokuName, KariHojoName, KariInputKbnName, KariZeiritsuKbnName, KariKazeiKbnName, KariSeikyuKbnCode, KariSeikyuKbnName, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KashiKamokuNaibuID, KashiHojoNaibuID, KashiBumonNaibuID, KashiKamokuCode, KashiHojoCode, KashiBumonCode, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, KashiKamokuName, KashiHojoName, KashiInputKbnName, KashiZeiritsuKbnName, KashiKazeiKbnName, KashiSeikyuKbnCode, KashiSeikyuKbnName, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, ShohizeiTorihikiKbn, ShohizeiKingaku, Kingaku, Tekiyo, KakuninMarkNaibuID, KakuninMarkName, ActionKbn, FusenDeleteKbn, FusenTitle, FusenText, FusenColorKbn, InputStyleKbn, ModeKbn, SakuseiKbn, KoshinKbn, TokureiName, IsZeigakuOverWrite, IsZeigakuDenpyoOmit, RowVersion, LastUpdateUserID, LastUpdateTime}
+            Dim columnValuesArray() As Object = New Object() {TanitsuUIKanriID, JimushoID, NaibuID, DenpyoKanriNumber, SerialNumber, DeleteKbn, DeleteKbnName, KessanKbn, KessanKbnName, NaibuTorihikiKbn, InputSortNumber, DenpyoNumber, Tsukisu, DenpyoYear, DenpyoMonth, DenpyoDay, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariBumonNaibuID, KariKamokuCode, KariHojoCode, KariBumonCode, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, KariKamokuName, KariHojoName, KariInputKbnName, KariZeiritsuKbnName, KariKazeiKbnName, KariSeikyuKbnCode, KariSeikyuKbnName, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KashiKamokuNaibuID, KashiHojoNaibuID, KashiBumonNaibuID, KashiKamokuCode, KashiHojoCode, KashiBumonCode, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, KashiKamokuName, KashiHojoName, KashiInputKbnName, KashiZeiritsuKbnName, KashiKazeiKbnName, KashiSeikyuKbnCode, KashiSeikyuKbnName, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, ShohizeiTorihikiKbn, ShohizeiKingaku, Kingaku, Tekiyo, KakuninMarkNaibuID, KakuninMarkName, ActionKbn, FusenDeleteKbn, FusenTitle, FusenText, FusenColorKbn, InputStyleKbn, ModeKbn, SakuseiKbn, KoshinKbn, TokureiName, IsZeigakuOverWrite, IsZeigakuDenpyoOmit, RowVersion, LastUpdateUserID, LastUpdateTime, KikanFrom, KikanTo, BumonCD, TantoushaCD, KanjoKamokuCD, HojoKamokuCD, BaraiUkeTorihikisakiCD, Kazei, ZeikbnCD, IsGaika, GaikaCurrCD, GaikaRate, GaikaTeiseiKanjoKamokuCD, GaikaTeiseiHojoKamokuCD, GaikaTeiseiKomokuCD, Zeiritsu, KanjoKamokuEda, HojoKamokuEda, BaraiUkeTorihikisakiEda, KomokuKamokuList, KomokuList, HasPublicCd_Project, PublicCd_Project, InputKey, KariTorihikiKbnNaibuID, KashiTorihikiKbnNaibuID, ChildDataNumber}
             rowC_ZaiTannitsuInfoRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowC_ZaiTannitsuInfoRow)
             Return rowC_ZaiTannitsuInfoRow
@@ -1234,6 +1564,33 @@ Partial Public Class CZaiTannitsuInfoData
             Me.columnRowVersion = MyBase.Columns("RowVersion")
             Me.columnLastUpdateUserID = MyBase.Columns("LastUpdateUserID")
             Me.columnLastUpdateTime = MyBase.Columns("LastUpdateTime")
+            Me.columnKikanFrom = MyBase.Columns("KikanFrom")
+            Me.columnKikanTo = MyBase.Columns("KikanTo")
+            Me.columnBumonCD = MyBase.Columns("BumonCD")
+            Me.columnTantoushaCD = MyBase.Columns("TantoushaCD")
+            Me.columnKanjoKamokuCD = MyBase.Columns("KanjoKamokuCD")
+            Me.columnHojoKamokuCD = MyBase.Columns("HojoKamokuCD")
+            Me.columnBaraiUkeTorihikisakiCD = MyBase.Columns("BaraiUkeTorihikisakiCD")
+            Me.columnKazei = MyBase.Columns("Kazei")
+            Me.columnZeikbnCD = MyBase.Columns("ZeikbnCD")
+            Me.columnIsGaika = MyBase.Columns("IsGaika")
+            Me.columnGaikaCurrCD = MyBase.Columns("GaikaCurrCD")
+            Me.columnGaikaRate = MyBase.Columns("GaikaRate")
+            Me.columnGaikaTeiseiKanjoKamokuCD = MyBase.Columns("GaikaTeiseiKanjoKamokuCD")
+            Me.columnGaikaTeiseiHojoKamokuCD = MyBase.Columns("GaikaTeiseiHojoKamokuCD")
+            Me.columnGaikaTeiseiKomokuCD = MyBase.Columns("GaikaTeiseiKomokuCD")
+            Me.columnZeiritsu = MyBase.Columns("Zeiritsu")
+            Me.columnKanjoKamokuEda = MyBase.Columns("KanjoKamokuEda")
+            Me.columnHojoKamokuEda = MyBase.Columns("HojoKamokuEda")
+            Me.columnBaraiUkeTorihikisakiEda = MyBase.Columns("BaraiUkeTorihikisakiEda")
+            Me.columnKomokuKamokuList = MyBase.Columns("KomokuKamokuList")
+            Me.columnKomokuList = MyBase.Columns("KomokuList")
+            Me.columnHasPublicCd_Project = MyBase.Columns("HasPublicCd_Project")
+            Me.columnPublicCd_Project = MyBase.Columns("PublicCd_Project")
+            Me.columnInputKey = MyBase.Columns("InputKey")
+            Me.columnKariTorihikiKbnNaibuID = MyBase.Columns("KariTorihikiKbnNaibuID")
+            Me.columnKashiTorihikiKbnNaibuID = MyBase.Columns("KashiTorihikiKbnNaibuID")
+            Me.columnChildDataNumber = MyBase.Columns("ChildDataNumber")
         End Sub
     End Class
     
@@ -1370,6 +1727,654 @@ Partial Public Class CZaiTannitsuInfoData
             End Get
             Set
                 Me(Me.tableC_ZaiTannitsuInfo.LastUpdateTimeColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKikanFrom() As Object
+            Get
+                Return Me(Me.tableC_ZaiTannitsuInfo.KikanFromColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.KikanFromColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KikanFrom() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableC_ZaiTannitsuInfo.KikanFromColumn.ColumnName),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTannitsuInfo' にある列 'KikanFrom' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.KikanFromColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKikanTo() As Object
+            Get
+                Return Me(Me.tableC_ZaiTannitsuInfo.KikanToColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.KikanToColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KikanTo() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableC_ZaiTannitsuInfo.KikanToColumn.ColumnName),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTannitsuInfo' にある列 'KikanTo' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.KikanToColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NBumonCD() As Object
+            Get
+                Return Me(Me.tableC_ZaiTannitsuInfo.BumonCDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.BumonCDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property BumonCD() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTannitsuInfo.BumonCDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTannitsuInfo' にある列 'BumonCD' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.BumonCDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NTantoushaCD() As Object
+            Get
+                Return Me(Me.tableC_ZaiTannitsuInfo.TantoushaCDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.TantoushaCDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property TantoushaCD() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTannitsuInfo.TantoushaCDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTannitsuInfo' にある列 'TantoushaCD' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.TantoushaCDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKanjoKamokuCD() As Object
+            Get
+                Return Me(Me.tableC_ZaiTannitsuInfo.KanjoKamokuCDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.KanjoKamokuCDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KanjoKamokuCD() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTannitsuInfo.KanjoKamokuCDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTannitsuInfo' にある列 'KanjoKamokuCD' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.KanjoKamokuCDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHojoKamokuCD() As Object
+            Get
+                Return Me(Me.tableC_ZaiTannitsuInfo.HojoKamokuCDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.HojoKamokuCDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HojoKamokuCD() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTannitsuInfo.HojoKamokuCDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTannitsuInfo' にある列 'HojoKamokuCD' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.HojoKamokuCDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NBaraiUkeTorihikisakiCD() As Object
+            Get
+                Return Me(Me.tableC_ZaiTannitsuInfo.BaraiUkeTorihikisakiCDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.BaraiUkeTorihikisakiCDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property BaraiUkeTorihikisakiCD() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTannitsuInfo.BaraiUkeTorihikisakiCDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTannitsuInfo' にある列 'BaraiUkeTorihikisakiCD' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.BaraiUkeTorihikisakiCDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKazei() As Object
+            Get
+                Return Me(Me.tableC_ZaiTannitsuInfo.KazeiColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.KazeiColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Kazei() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTannitsuInfo.KazeiColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTannitsuInfo' にある列 'Kazei' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.KazeiColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZeikbnCD() As Object
+            Get
+                Return Me(Me.tableC_ZaiTannitsuInfo.ZeikbnCDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.ZeikbnCDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property ZeikbnCD() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTannitsuInfo.ZeikbnCDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTannitsuInfo' にある列 'ZeikbnCD' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.ZeikbnCDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NIsGaika() As Object
+            Get
+                Return Me(Me.tableC_ZaiTannitsuInfo.IsGaikaColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.IsGaikaColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property IsGaika() As Boolean
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableC_ZaiTannitsuInfo.IsGaikaColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTannitsuInfo' にある列 'IsGaika' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.IsGaikaColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NGaikaCurrCD() As Object
+            Get
+                Return Me(Me.tableC_ZaiTannitsuInfo.GaikaCurrCDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.GaikaCurrCDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property GaikaCurrCD() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTannitsuInfo.GaikaCurrCDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTannitsuInfo' にある列 'GaikaCurrCD' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.GaikaCurrCDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NGaikaRate() As Object
+            Get
+                Return Me(Me.tableC_ZaiTannitsuInfo.GaikaRateColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.GaikaRateColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property GaikaRate() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiTannitsuInfo.GaikaRateColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTannitsuInfo' にある列 'GaikaRate' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.GaikaRateColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NGaikaTeiseiKanjoKamokuCD() As Object
+            Get
+                Return Me(Me.tableC_ZaiTannitsuInfo.GaikaTeiseiKanjoKamokuCDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.GaikaTeiseiKanjoKamokuCDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property GaikaTeiseiKanjoKamokuCD() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTannitsuInfo.GaikaTeiseiKanjoKamokuCDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTannitsuInfo' にある列 'GaikaTeiseiKanjoKamokuCD' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.GaikaTeiseiKanjoKamokuCDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NGaikaTeiseiHojoKamokuCD() As Object
+            Get
+                Return Me(Me.tableC_ZaiTannitsuInfo.GaikaTeiseiHojoKamokuCDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.GaikaTeiseiHojoKamokuCDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property GaikaTeiseiHojoKamokuCD() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTannitsuInfo.GaikaTeiseiHojoKamokuCDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTannitsuInfo' にある列 'GaikaTeiseiHojoKamokuCD' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.GaikaTeiseiHojoKamokuCDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NGaikaTeiseiKomokuCD() As Object
+            Get
+                Return Me(Me.tableC_ZaiTannitsuInfo.GaikaTeiseiKomokuCDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.GaikaTeiseiKomokuCDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property GaikaTeiseiKomokuCD() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTannitsuInfo.GaikaTeiseiKomokuCDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTannitsuInfo' にある列 'GaikaTeiseiKomokuCD' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.GaikaTeiseiKomokuCDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZeiritsu() As Object
+            Get
+                Return Me(Me.tableC_ZaiTannitsuInfo.ZeiritsuColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.ZeiritsuColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Zeiritsu() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTannitsuInfo.ZeiritsuColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTannitsuInfo' にある列 'Zeiritsu' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.ZeiritsuColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKanjoKamokuEda() As Object
+            Get
+                Return Me(Me.tableC_ZaiTannitsuInfo.KanjoKamokuEdaColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.KanjoKamokuEdaColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KanjoKamokuEda() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTannitsuInfo.KanjoKamokuEdaColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTannitsuInfo' にある列 'KanjoKamokuEda' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.KanjoKamokuEdaColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHojoKamokuEda() As Object
+            Get
+                Return Me(Me.tableC_ZaiTannitsuInfo.HojoKamokuEdaColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.HojoKamokuEdaColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HojoKamokuEda() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTannitsuInfo.HojoKamokuEdaColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTannitsuInfo' にある列 'HojoKamokuEda' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.HojoKamokuEdaColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NBaraiUkeTorihikisakiEda() As Object
+            Get
+                Return Me(Me.tableC_ZaiTannitsuInfo.BaraiUkeTorihikisakiEdaColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.BaraiUkeTorihikisakiEdaColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property BaraiUkeTorihikisakiEda() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTannitsuInfo.BaraiUkeTorihikisakiEdaColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTannitsuInfo' にある列 'BaraiUkeTorihikisakiEda' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.BaraiUkeTorihikisakiEdaColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKomokuKamokuList() As Object
+            Get
+                Return Me(Me.tableC_ZaiTannitsuInfo.KomokuKamokuListColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.KomokuKamokuListColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KomokuKamokuList() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTannitsuInfo.KomokuKamokuListColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTannitsuInfo' にある列 'KomokuKamokuList' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.KomokuKamokuListColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKomokuList() As Object
+            Get
+                Return Me(Me.tableC_ZaiTannitsuInfo.KomokuListColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.KomokuListColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KomokuList() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTannitsuInfo.KomokuListColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTannitsuInfo' にある列 'KomokuList' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.KomokuListColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHasPublicCd_Project() As Object
+            Get
+                Return Me(Me.tableC_ZaiTannitsuInfo.HasPublicCd_ProjectColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.HasPublicCd_ProjectColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HasPublicCd_Project() As Boolean
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableC_ZaiTannitsuInfo.HasPublicCd_ProjectColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTannitsuInfo' にある列 'HasPublicCd_Project' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.HasPublicCd_ProjectColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NPublicCd_Project() As Object
+            Get
+                Return Me(Me.tableC_ZaiTannitsuInfo.PublicCd_ProjectColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.PublicCd_ProjectColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property PublicCd_Project() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTannitsuInfo.PublicCd_ProjectColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTannitsuInfo' にある列 'PublicCd_Project' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.PublicCd_ProjectColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NInputKey() As Object
+            Get
+                Return Me(Me.tableC_ZaiTannitsuInfo.InputKeyColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.InputKeyColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property InputKey() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTannitsuInfo.InputKeyColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTannitsuInfo' にある列 'InputKey' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.InputKeyColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKariTorihikiKbnNaibuID() As Object
+            Get
+                Return Me(Me.tableC_ZaiTannitsuInfo.KariTorihikiKbnNaibuIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.KariTorihikiKbnNaibuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KariTorihikiKbnNaibuID() As Integer
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiTannitsuInfo.KariTorihikiKbnNaibuIDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTannitsuInfo' にある列 'KariTorihikiKbnNaibuID' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.KariTorihikiKbnNaibuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKashiTorihikiKbnNaibuID() As Object
+            Get
+                Return Me(Me.tableC_ZaiTannitsuInfo.KashiTorihikiKbnNaibuIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.KashiTorihikiKbnNaibuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KashiTorihikiKbnNaibuID() As Integer
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiTannitsuInfo.KashiTorihikiKbnNaibuIDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTannitsuInfo' にある列 'KashiTorihikiKbnNaibuID' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.KashiTorihikiKbnNaibuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NChildDataNumber() As Object
+            Get
+                Return Me(Me.tableC_ZaiTannitsuInfo.ChildDataNumberColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.ChildDataNumberColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property ChildDataNumber() As Integer
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiTannitsuInfo.ChildDataNumberColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTannitsuInfo' にある列 'ChildDataNumber' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiTannitsuInfo.ChildDataNumberColumn.ColumnName) = value
             End Set
         End Property
         
@@ -2295,6 +3300,330 @@ Partial Public Class CZaiTannitsuInfoData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetLastUpdateTimeNull()
             Me(Me.tableC_ZaiTannitsuInfo.LastUpdateTimeColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKikanFromNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTannitsuInfo.KikanFromColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKikanFromNull()
+            Me(Me.tableC_ZaiTannitsuInfo.KikanFromColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKikanToNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTannitsuInfo.KikanToColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKikanToNull()
+            Me(Me.tableC_ZaiTannitsuInfo.KikanToColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsBumonCDNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTannitsuInfo.BumonCDColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetBumonCDNull()
+            Me(Me.tableC_ZaiTannitsuInfo.BumonCDColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsTantoushaCDNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTannitsuInfo.TantoushaCDColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetTantoushaCDNull()
+            Me(Me.tableC_ZaiTannitsuInfo.TantoushaCDColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKanjoKamokuCDNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTannitsuInfo.KanjoKamokuCDColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKanjoKamokuCDNull()
+            Me(Me.tableC_ZaiTannitsuInfo.KanjoKamokuCDColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHojoKamokuCDNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTannitsuInfo.HojoKamokuCDColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHojoKamokuCDNull()
+            Me(Me.tableC_ZaiTannitsuInfo.HojoKamokuCDColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsBaraiUkeTorihikisakiCDNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTannitsuInfo.BaraiUkeTorihikisakiCDColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetBaraiUkeTorihikisakiCDNull()
+            Me(Me.tableC_ZaiTannitsuInfo.BaraiUkeTorihikisakiCDColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKazeiNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTannitsuInfo.KazeiColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKazeiNull()
+            Me(Me.tableC_ZaiTannitsuInfo.KazeiColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZeikbnCDNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTannitsuInfo.ZeikbnCDColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZeikbnCDNull()
+            Me(Me.tableC_ZaiTannitsuInfo.ZeikbnCDColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsIsGaikaNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTannitsuInfo.IsGaikaColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetIsGaikaNull()
+            Me(Me.tableC_ZaiTannitsuInfo.IsGaikaColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsGaikaCurrCDNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTannitsuInfo.GaikaCurrCDColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetGaikaCurrCDNull()
+            Me(Me.tableC_ZaiTannitsuInfo.GaikaCurrCDColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsGaikaRateNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTannitsuInfo.GaikaRateColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetGaikaRateNull()
+            Me(Me.tableC_ZaiTannitsuInfo.GaikaRateColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsGaikaTeiseiKanjoKamokuCDNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTannitsuInfo.GaikaTeiseiKanjoKamokuCDColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetGaikaTeiseiKanjoKamokuCDNull()
+            Me(Me.tableC_ZaiTannitsuInfo.GaikaTeiseiKanjoKamokuCDColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsGaikaTeiseiHojoKamokuCDNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTannitsuInfo.GaikaTeiseiHojoKamokuCDColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetGaikaTeiseiHojoKamokuCDNull()
+            Me(Me.tableC_ZaiTannitsuInfo.GaikaTeiseiHojoKamokuCDColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsGaikaTeiseiKomokuCDNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTannitsuInfo.GaikaTeiseiKomokuCDColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetGaikaTeiseiKomokuCDNull()
+            Me(Me.tableC_ZaiTannitsuInfo.GaikaTeiseiKomokuCDColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZeiritsuNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTannitsuInfo.ZeiritsuColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZeiritsuNull()
+            Me(Me.tableC_ZaiTannitsuInfo.ZeiritsuColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKanjoKamokuEdaNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTannitsuInfo.KanjoKamokuEdaColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKanjoKamokuEdaNull()
+            Me(Me.tableC_ZaiTannitsuInfo.KanjoKamokuEdaColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHojoKamokuEdaNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTannitsuInfo.HojoKamokuEdaColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHojoKamokuEdaNull()
+            Me(Me.tableC_ZaiTannitsuInfo.HojoKamokuEdaColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsBaraiUkeTorihikisakiEdaNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTannitsuInfo.BaraiUkeTorihikisakiEdaColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetBaraiUkeTorihikisakiEdaNull()
+            Me(Me.tableC_ZaiTannitsuInfo.BaraiUkeTorihikisakiEdaColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKomokuKamokuListNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTannitsuInfo.KomokuKamokuListColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKomokuKamokuListNull()
+            Me(Me.tableC_ZaiTannitsuInfo.KomokuKamokuListColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKomokuListNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTannitsuInfo.KomokuListColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKomokuListNull()
+            Me(Me.tableC_ZaiTannitsuInfo.KomokuListColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHasPublicCd_ProjectNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTannitsuInfo.HasPublicCd_ProjectColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHasPublicCd_ProjectNull()
+            Me(Me.tableC_ZaiTannitsuInfo.HasPublicCd_ProjectColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsPublicCd_ProjectNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTannitsuInfo.PublicCd_ProjectColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetPublicCd_ProjectNull()
+            Me(Me.tableC_ZaiTannitsuInfo.PublicCd_ProjectColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsInputKeyNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTannitsuInfo.InputKeyColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetInputKeyNull()
+            Me(Me.tableC_ZaiTannitsuInfo.InputKeyColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKariTorihikiKbnNaibuIDNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTannitsuInfo.KariTorihikiKbnNaibuIDColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKariTorihikiKbnNaibuIDNull()
+            Me(Me.tableC_ZaiTannitsuInfo.KariTorihikiKbnNaibuIDColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKashiTorihikiKbnNaibuIDNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTannitsuInfo.KashiTorihikiKbnNaibuIDColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKashiTorihikiKbnNaibuIDNull()
+            Me(Me.tableC_ZaiTannitsuInfo.KashiTorihikiKbnNaibuIDColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsChildDataNumberNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTannitsuInfo.ChildDataNumberColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetChildDataNumberNull()
+            Me(Me.tableC_ZaiTannitsuInfo.ChildDataNumberColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

@@ -275,15 +275,15 @@ Partial Public Class CZaiTsukisuData
         
         Private columnKiKbn As Global.System.Data.DataColumn
         
-        Private columnTsuki As Global.System.Data.DataColumn
+        Private columnTsukisu As Global.System.Data.DataColumn
         
-        Private columnSortNumber As Global.System.Data.DataColumn
+        Private columnTsuki As Global.System.Data.DataColumn
         
         Private columnKikanFrom As Global.System.Data.DataColumn
         
         Private columnKikanTo As Global.System.Data.DataColumn
         
-        Private columnTsukisu As Global.System.Data.DataColumn
+        Private columnSortNumber As Global.System.Data.DataColumn
         
         Private columnYukoKbn As Global.System.Data.DataColumn
         
@@ -334,17 +334,17 @@ Partial Public Class CZaiTsukisuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property TsukiColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property TsukisuColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnTsuki
+                Return Me.columnTsukisu
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property SortNumberColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property TsukiColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnSortNumber
+                Return Me.columnTsuki
             End Get
         End Property
         
@@ -366,9 +366,9 @@ Partial Public Class CZaiTsukisuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property TsukisuColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property SortNumberColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnTsukisu
+                Return Me.columnSortNumber
             End Get
         End Property
         
@@ -425,9 +425,9 @@ Partial Public Class CZaiTsukisuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiTsukisuRow(ByVal KiKbn As Integer, ByVal Tsuki As Integer, ByVal SortNumber As Integer, ByVal KikanFrom As Date, ByVal KikanTo As Date, ByVal Tsukisu As Integer, ByVal YukoKbn As Boolean, ByVal ShiwakeInputUmu As Boolean) As C_ZaiTsukisuRow
+        Public Overloads Function AddC_ZaiTsukisuRow(ByVal KiKbn As Integer, ByVal Tsukisu As Integer, ByVal Tsuki As Integer, ByVal KikanFrom As Date, ByVal KikanTo As Date, ByVal SortNumber As Integer, ByVal YukoKbn As Boolean, ByVal ShiwakeInputUmu As Boolean) As C_ZaiTsukisuRow
             Dim rowC_ZaiTsukisuRow As C_ZaiTsukisuRow = CType(Me.NewRow,C_ZaiTsukisuRow)
-            Dim columnValuesArray() As Object = New Object() {KiKbn, Tsuki, SortNumber, KikanFrom, KikanTo, Tsukisu, YukoKbn, ShiwakeInputUmu}
+            Dim columnValuesArray() As Object = New Object() {KiKbn, Tsukisu, Tsuki, KikanFrom, KikanTo, SortNumber, YukoKbn, ShiwakeInputUmu}
             rowC_ZaiTsukisuRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowC_ZaiTsukisuRow)
             Return rowC_ZaiTsukisuRow
@@ -457,11 +457,11 @@ Partial Public Class CZaiTsukisuData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
             Me.columnKiKbn = MyBase.Columns("KiKbn")
+            Me.columnTsukisu = MyBase.Columns("Tsukisu")
             Me.columnTsuki = MyBase.Columns("Tsuki")
-            Me.columnSortNumber = MyBase.Columns("SortNumber")
             Me.columnKikanFrom = MyBase.Columns("KikanFrom")
             Me.columnKikanTo = MyBase.Columns("KikanTo")
-            Me.columnTsukisu = MyBase.Columns("Tsukisu")
+            Me.columnSortNumber = MyBase.Columns("SortNumber")
             Me.columnYukoKbn = MyBase.Columns("YukoKbn")
             Me.columnShiwakeInputUmu = MyBase.Columns("ShiwakeInputUmu")
         End Sub
@@ -471,16 +471,16 @@ Partial Public Class CZaiTsukisuData
         Private Sub InitClass()
             Me.columnKiKbn = New Global.System.Data.DataColumn("KiKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKiKbn)
+            Me.columnTsukisu = New Global.System.Data.DataColumn("Tsukisu", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTsukisu)
             Me.columnTsuki = New Global.System.Data.DataColumn("Tsuki", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsuki)
-            Me.columnSortNumber = New Global.System.Data.DataColumn("SortNumber", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnSortNumber)
             Me.columnKikanFrom = New Global.System.Data.DataColumn("KikanFrom", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKikanFrom)
             Me.columnKikanTo = New Global.System.Data.DataColumn("KikanTo", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKikanTo)
-            Me.columnTsukisu = New Global.System.Data.DataColumn("Tsukisu", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnTsukisu)
+            Me.columnSortNumber = New Global.System.Data.DataColumn("SortNumber", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSortNumber)
             Me.columnYukoKbn = New Global.System.Data.DataColumn("YukoKbn", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnYukoKbn)
             Me.columnShiwakeInputUmu = New Global.System.Data.DataColumn("ShiwakeInputUmu", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
@@ -651,6 +651,26 @@ Partial Public Class CZaiTsukisuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NTsukisu() As Object
+            Get
+                Return Me(Me.tableC_ZaiTsukisu.TsukisuColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiTsukisu.TsukisuColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Tsukisu() As Integer
+            Get
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiTsukisu.TsukisuColumn.ColumnName))
+            End Get
+            Set
+                Me(Me.tableC_ZaiTsukisu.TsukisuColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NTsuki() As Object
             Get
                 Return Me(Me.tableC_ZaiTsukisu.TsukiColumn.ColumnName)
@@ -666,30 +686,6 @@ Partial Public Class CZaiTsukisuData
             End Get
             Set
                 Me(Me.tableC_ZaiTsukisu.TsukiColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NSortNumber() As Object
-            Get
-                Return Me(Me.tableC_ZaiTsukisu.SortNumberColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.SortNumberColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property SortNumber() As Integer
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiTsukisu.SortNumberColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'SortNumber' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiTsukisu.SortNumberColumn.ColumnName) = value
             End Set
         End Property
         
@@ -743,21 +739,25 @@ Partial Public Class CZaiTsukisuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NTsukisu() As Object
+        Public Property NSortNumber() As Object
             Get
-                Return Me(Me.tableC_ZaiTsukisu.TsukisuColumn.ColumnName)
+                Return Me(Me.tableC_ZaiTsukisu.SortNumberColumn.ColumnName)
             End Get
             Set
-                Me(Me.tableC_ZaiTsukisu.TsukisuColumn.ColumnName) = value
+                Me(Me.tableC_ZaiTsukisu.SortNumberColumn.ColumnName) = value
             End Set
         End Property
         
-        Public Property Tsukisu() As Integer
+        Public Property SortNumber() As Integer
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiTsukisu.TsukisuColumn.ColumnName))
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiTsukisu.SortNumberColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukisu' にある列 'SortNumber' の値は DBNull です。", e)
+                End Try
             End Get
             Set
-                Me(Me.tableC_ZaiTsukisu.TsukisuColumn.ColumnName) = value
+                Me(Me.tableC_ZaiTsukisu.SortNumberColumn.ColumnName) = value
             End Set
         End Property
         
@@ -811,18 +811,6 @@ Partial Public Class CZaiTsukisuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsSortNumberNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiTsukisu.SortNumberColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetSortNumberNull()
-            Me(Me.tableC_ZaiTsukisu.SortNumberColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsKikanFromNull() As Boolean
             Return Me.IsNull(Me.tableC_ZaiTsukisu.KikanFromColumn.ColumnName)
         End Function
@@ -843,6 +831,18 @@ Partial Public Class CZaiTsukisuData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetKikanToNull()
             Me(Me.tableC_ZaiTsukisu.KikanToColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsSortNumberNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiTsukisu.SortNumberColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetSortNumberNull()
+            Me(Me.tableC_ZaiTsukisu.SortNumberColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

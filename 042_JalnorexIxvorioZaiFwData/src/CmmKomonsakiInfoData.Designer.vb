@@ -805,7 +805,7 @@ Partial Public Class CmmKomonsakiInfoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_CmmKomonsakiInfoRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal FromJigyoNendo As String, ByVal ToJigyoNendo As String, ByVal KomonsakiID As String, ByVal ShimebiMonth As String, ByVal ShimebiDay As String, ByVal KazeiKbn As Integer, ByVal JigyobunruiKbn As Boolean, ByVal KomonsakiName As String, ByVal KamokuTaikeiName As String, ByVal ShohizeiShoriHoho As String, ByVal ShirekojoAnbunKbn As Boolean, ByVal ShohizeigakuHasuShori As String, ByVal JigyoKbn1 As Boolean, ByVal JigyoName1 As String, ByVal JigyoKbn2 As Boolean, ByVal JigyoName2 As String, ByVal JigyoKbn3 As Boolean, ByVal JigyoName3 As String, ByVal JigyoKbn4 As Boolean, ByVal JigyoName4 As String, ByVal JigyoKbn5 As Boolean, ByVal JigyoName5 As String, ByVal JigyoKbn6 As Boolean, ByVal JigyoName6 As String, ByVal JunzuruWariai As Decimal, ByVal Kisu As String, ByVal ParentKbn As String, ByVal ParentNaibuID As Integer, ByVal HyojiName As String, ByVal KanyoZeirishi As String, ByVal DaihyoshaName As String, ByVal KanyoZeirishiTel As String, ByVal HojinKojinKbn As String, ByVal Yago As String, ByVal Address1 As String, ByVal Address2 As String, ByVal ShinkokushoShuruiKbn As String, ByVal SubSystemID As String, ByVal KamokuTaikeiID As Integer, ByVal BumonKanriShiyoKbn As Boolean, ByVal ProjectKanriShiyoKbn As Boolean, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_CmmKomonsakiInfoRow
+        Public Overloads Function AddM_CmmKomonsakiInfoRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal FromJigyoNendo As Date, ByVal ToJigyoNendo As Date, ByVal KomonsakiID As String, ByVal ShimebiMonth As String, ByVal ShimebiDay As String, ByVal KazeiKbn As String, ByVal JigyobunruiKbn As Boolean, ByVal KomonsakiName As String, ByVal KamokuTaikeiName As String, ByVal ShohizeiShoriHoho As String, ByVal ShirekojoAnbunKbn As Boolean, ByVal ShohizeigakuHasuShori As String, ByVal JigyoKbn1 As Boolean, ByVal JigyoName1 As String, ByVal JigyoKbn2 As Boolean, ByVal JigyoName2 As String, ByVal JigyoKbn3 As Boolean, ByVal JigyoName3 As String, ByVal JigyoKbn4 As Boolean, ByVal JigyoName4 As String, ByVal JigyoKbn5 As Boolean, ByVal JigyoName5 As String, ByVal JigyoKbn6 As Boolean, ByVal JigyoName6 As String, ByVal JunzuruWariai As Decimal, ByVal Kisu As String, ByVal ParentKbn As String, ByVal ParentNaibuID As Integer, ByVal HyojiName As String, ByVal KanyoZeirishi As String, ByVal DaihyoshaName As String, ByVal KanyoZeirishiTel As String, ByVal HojinKojinKbn As String, ByVal Yago As String, ByVal Address1 As String, ByVal Address2 As String, ByVal ShinkokushoShuruiKbn As String, ByVal SubSystemID As String, ByVal KamokuTaikeiID As Integer, ByVal BumonKanriShiyoKbn As Boolean, ByVal ProjectKanriShiyoKbn As Boolean, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_CmmKomonsakiInfoRow
             Dim rowM_CmmKomonsakiInfoRow As M_CmmKomonsakiInfoRow = CType(Me.NewRow,M_CmmKomonsakiInfoRow)
             Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, FromJigyoNendo, ToJigyoNendo, KomonsakiID, ShimebiMonth, ShimebiDay, KazeiKbn, JigyobunruiKbn, KomonsakiName, KamokuTaikeiName, ShohizeiShoriHoho, ShirekojoAnbunKbn, ShohizeigakuHasuShori, JigyoKbn1, JigyoName1, JigyoKbn2, JigyoName2, JigyoKbn3, JigyoName3, JigyoKbn4, JigyoName4, JigyoKbn5, JigyoName5, JigyoKbn6, JigyoName6, JunzuruWariai, Kisu, ParentKbn, ParentNaibuID, HyojiName, KanyoZeirishi, DaihyoshaName, KanyoZeirishiTel, HojinKojinKbn, Yago, Address1, Address2, ShinkokushoShuruiKbn, SubSystemID, KamokuTaikeiID, BumonKanriShiyoKbn, ProjectKanriShiyoKbn, RowVersion, LastUpdateUserID, LastUpdateTime}
             rowM_CmmKomonsakiInfoRow.ItemArray = columnValuesArray
@@ -885,9 +885,9 @@ Partial Public Class CmmKomonsakiInfoData
             MyBase.Columns.Add(Me.columnJimushoID)
             Me.columnNaibuID = New Global.System.Data.DataColumn("NaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNaibuID)
-            Me.columnFromJigyoNendo = New Global.System.Data.DataColumn("FromJigyoNendo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnFromJigyoNendo = New Global.System.Data.DataColumn("FromJigyoNendo", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFromJigyoNendo)
-            Me.columnToJigyoNendo = New Global.System.Data.DataColumn("ToJigyoNendo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnToJigyoNendo = New Global.System.Data.DataColumn("ToJigyoNendo", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnToJigyoNendo)
             Me.columnKomonsakiID = New Global.System.Data.DataColumn("KomonsakiID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKomonsakiID)
@@ -895,7 +895,7 @@ Partial Public Class CmmKomonsakiInfoData
             MyBase.Columns.Add(Me.columnShimebiMonth)
             Me.columnShimebiDay = New Global.System.Data.DataColumn("ShimebiDay", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShimebiDay)
-            Me.columnKazeiKbn = New Global.System.Data.DataColumn("KazeiKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKazeiKbn = New Global.System.Data.DataColumn("KazeiKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKazeiKbn)
             Me.columnJigyobunruiKbn = New Global.System.Data.DataColumn("JigyobunruiKbn", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnJigyobunruiKbn)
@@ -1172,10 +1172,10 @@ Partial Public Class CmmKomonsakiInfoData
             End Set
         End Property
         
-        Public Property FromJigyoNendo() As String
+        Public Property FromJigyoNendo() As Date
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_CmmKomonsakiInfo.FromJigyoNendoColumn.ColumnName))
+                    Return CType(Me(Me.tableM_CmmKomonsakiInfo.FromJigyoNendoColumn.ColumnName),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_CmmKomonsakiInfo' にある列 'FromJigyoNendo' の値は DBNull です。", e)
                 End Try
@@ -1196,10 +1196,10 @@ Partial Public Class CmmKomonsakiInfoData
             End Set
         End Property
         
-        Public Property ToJigyoNendo() As String
+        Public Property ToJigyoNendo() As Date
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_CmmKomonsakiInfo.ToJigyoNendoColumn.ColumnName))
+                    Return CType(Me(Me.tableM_CmmKomonsakiInfo.ToJigyoNendoColumn.ColumnName),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_CmmKomonsakiInfo' にある列 'ToJigyoNendo' の値は DBNull です。", e)
                 End Try
@@ -1292,10 +1292,10 @@ Partial Public Class CmmKomonsakiInfoData
             End Set
         End Property
         
-        Public Property KazeiKbn() As Integer
+        Public Property KazeiKbn() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_CmmKomonsakiInfo.KazeiKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_CmmKomonsakiInfo.KazeiKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_CmmKomonsakiInfo' にある列 'KazeiKbn' の値は DBNull です。", e)
                 End Try

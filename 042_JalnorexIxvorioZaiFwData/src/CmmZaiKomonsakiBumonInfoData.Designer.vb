@@ -419,6 +419,8 @@ Partial Public Class CmmZaiKomonsakiBumonInfoData
         
         Private columnLastUpdateTime As Global.System.Data.DataColumn
         
+        Private columnProjectHaifuKijunCode As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -1039,6 +1041,14 @@ Partial Public Class CmmZaiKomonsakiBumonInfoData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ProjectHaifuKijunCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProjectHaifuKijunCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -1075,9 +1085,9 @@ Partial Public Class CmmZaiKomonsakiBumonInfoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_CmmZaiKomonsakiBumonInfoRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal BumonNaibuID As Integer, ByVal BumonCode As String, ByVal KyotsuhiBumon As String, ByVal SortNumber As Integer, ByVal BumonLevel As String, ByVal ParentBumonNaibuID As Integer, ByVal JigyoKbn As Integer, ByVal BumonName As String, ByVal MasterKbn As String, ByVal TimeStampDate As Date, ByVal ActionKbn As String, ByVal UserID As String, ByVal KamokuNaibuID As Integer, ByVal HojoNaibuID As Integer, ByVal Code As String, ByVal Name As String, ByVal Tsukisu As Integer, ByVal RenBan As Integer, ByVal FromJigyoNendoEra As String, ByVal FromJigyoNendoYY As Integer, ByVal FromJigyoNendoMM As Integer, ByVal FromJigyoNendoDD As Integer, ByVal ToJigyoNendoEra As String, ByVal ToJigyoNendoYY As Integer, ByVal ToJigyoNendoMM As Integer, ByVal ToJigyoNendoDD As Integer, ByVal TeishutsuEra As String, ByVal TeishutsuNen As Integer, ByVal TeishutsuTsuki As Integer, ByVal YosanKbn As String, ByVal BumonCode1 As String, ByVal BumonCode2 As String, ByVal BumonCode3 As String, ByVal BumonCode4 As String, ByVal BumonCode5 As String, ByVal BumonCode6 As String, ByVal BumonName1 As String, ByVal BumonName2 As String, ByVal BumonName3 As String, ByVal BumonName4 As String, ByVal BumonName5 As String, ByVal BumonName6 As String, ByVal JimushoName As String, ByVal HaifuGakuKbn As String, ByVal SetteiKbn As String, ByVal Furigana As String, ByVal InyoKamokuNaibuID As Integer, ByVal GyoKbn As Integer, ByVal KamokuTotalSeifuKbn As String, ByVal KamokuCodeChar As String, ByVal GokeiNaibuID As Integer, ByVal HasseiKin1 As String, ByVal HasseiKin2 As String, ByVal HasseiKin3 As String, ByVal HasseiKin4 As String, ByVal HasseiKin5 As String, ByVal RuikeiKin1 As String, ByVal RuikeiKin2 As String, ByVal RuikeiKin3 As String, ByVal RuikeiKin4 As String, ByVal RuikeiKin5 As String, ByVal KamokuCode As Integer, ByVal HyojiName As String, ByVal HojoCode As String, ByVal ShiyoKbn As String, ByVal HojoShiyoKbn As Boolean, ByVal KanseiDate As String, ByVal DenpyoDate As Date, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_CmmZaiKomonsakiBumonInfoRow
+        Public Overloads Function AddM_CmmZaiKomonsakiBumonInfoRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal BumonNaibuID As Integer, ByVal BumonCode As String, ByVal KyotsuhiBumon As String, ByVal SortNumber As Integer, ByVal BumonLevel As String, ByVal ParentBumonNaibuID As Integer, ByVal JigyoKbn As String, ByVal BumonName As String, ByVal MasterKbn As String, ByVal TimeStampDate As Date, ByVal ActionKbn As String, ByVal UserID As String, ByVal KamokuNaibuID As Integer, ByVal HojoNaibuID As Integer, ByVal Code As String, ByVal Name As String, ByVal Tsukisu As Integer, ByVal RenBan As Integer, ByVal FromJigyoNendoEra As String, ByVal FromJigyoNendoYY As Integer, ByVal FromJigyoNendoMM As Integer, ByVal FromJigyoNendoDD As Integer, ByVal ToJigyoNendoEra As String, ByVal ToJigyoNendoYY As Integer, ByVal ToJigyoNendoMM As Integer, ByVal ToJigyoNendoDD As Integer, ByVal TeishutsuEra As String, ByVal TeishutsuNen As Integer, ByVal TeishutsuTsuki As Integer, ByVal YosanKbn As String, ByVal BumonCode1 As String, ByVal BumonCode2 As String, ByVal BumonCode3 As String, ByVal BumonCode4 As String, ByVal BumonCode5 As String, ByVal BumonCode6 As String, ByVal BumonName1 As String, ByVal BumonName2 As String, ByVal BumonName3 As String, ByVal BumonName4 As String, ByVal BumonName5 As String, ByVal BumonName6 As String, ByVal JimushoName As String, ByVal HaifuGakuKbn As String, ByVal SetteiKbn As String, ByVal Furigana As String, ByVal InyoKamokuNaibuID As Integer, ByVal GyoKbn As Integer, ByVal KamokuTotalSeifuKbn As String, ByVal KamokuCodeChar As String, ByVal GokeiNaibuID As Integer, ByVal HasseiKin1 As String, ByVal HasseiKin2 As String, ByVal HasseiKin3 As String, ByVal HasseiKin4 As String, ByVal HasseiKin5 As String, ByVal RuikeiKin1 As String, ByVal RuikeiKin2 As String, ByVal RuikeiKin3 As String, ByVal RuikeiKin4 As String, ByVal RuikeiKin5 As String, ByVal KamokuCode As Integer, ByVal HyojiName As String, ByVal HojoCode As String, ByVal ShiyoKbn As String, ByVal HojoShiyoKbn As Boolean, ByVal KanseiDate As String, ByVal DenpyoDate As Date, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date, ByVal ProjectHaifuKijunCode As String) As M_CmmZaiKomonsakiBumonInfoRow
             Dim rowM_CmmZaiKomonsakiBumonInfoRow As M_CmmZaiKomonsakiBumonInfoRow = CType(Me.NewRow,M_CmmZaiKomonsakiBumonInfoRow)
-            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, BumonNaibuID, BumonCode, KyotsuhiBumon, SortNumber, BumonLevel, ParentBumonNaibuID, JigyoKbn, BumonName, MasterKbn, TimeStampDate, ActionKbn, UserID, KamokuNaibuID, HojoNaibuID, Code, Name, Tsukisu, RenBan, FromJigyoNendoEra, FromJigyoNendoYY, FromJigyoNendoMM, FromJigyoNendoDD, ToJigyoNendoEra, ToJigyoNendoYY, ToJigyoNendoMM, ToJigyoNendoDD, TeishutsuEra, TeishutsuNen, TeishutsuTsuki, YosanKbn, BumonCode1, BumonCode2, BumonCode3, BumonCode4, BumonCode5, BumonCode6, BumonName1, BumonName2, BumonName3, BumonName4, BumonName5, BumonName6, JimushoName, HaifuGakuKbn, SetteiKbn, Furigana, InyoKamokuNaibuID, GyoKbn, KamokuTotalSeifuKbn, KamokuCodeChar, GokeiNaibuID, HasseiKin1, HasseiKin2, HasseiKin3, HasseiKin4, HasseiKin5, RuikeiKin1, RuikeiKin2, RuikeiKin3, RuikeiKin4, RuikeiKin5, KamokuCode, HyojiName, HojoCode, ShiyoKbn, HojoShiyoKbn, KanseiDate, DenpyoDate, RowVersion, LastUpdateUserID, LastUpdateTime}
+            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, BumonNaibuID, BumonCode, KyotsuhiBumon, SortNumber, BumonLevel, ParentBumonNaibuID, JigyoKbn, BumonName, MasterKbn, TimeStampDate, ActionKbn, UserID, KamokuNaibuID, HojoNaibuID, Code, Name, Tsukisu, RenBan, FromJigyoNendoEra, FromJigyoNendoYY, FromJigyoNendoMM, FromJigyoNendoDD, ToJigyoNendoEra, ToJigyoNendoYY, ToJigyoNendoMM, ToJigyoNendoDD, TeishutsuEra, TeishutsuNen, TeishutsuTsuki, YosanKbn, BumonCode1, BumonCode2, BumonCode3, BumonCode4, BumonCode5, BumonCode6, BumonName1, BumonName2, BumonName3, BumonName4, BumonName5, BumonName6, JimushoName, HaifuGakuKbn, SetteiKbn, Furigana, InyoKamokuNaibuID, GyoKbn, KamokuTotalSeifuKbn, KamokuCodeChar, GokeiNaibuID, HasseiKin1, HasseiKin2, HasseiKin3, HasseiKin4, HasseiKin5, RuikeiKin1, RuikeiKin2, RuikeiKin3, RuikeiKin4, RuikeiKin5, KamokuCode, HyojiName, HojoCode, ShiyoKbn, HojoShiyoKbn, KanseiDate, DenpyoDate, RowVersion, LastUpdateUserID, LastUpdateTime, ProjectHaifuKijunCode}
             rowM_CmmZaiKomonsakiBumonInfoRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowM_CmmZaiKomonsakiBumonInfoRow)
             Return rowM_CmmZaiKomonsakiBumonInfoRow
@@ -1179,6 +1189,7 @@ Partial Public Class CmmZaiKomonsakiBumonInfoData
             Me.columnRowVersion = MyBase.Columns("RowVersion")
             Me.columnLastUpdateUserID = MyBase.Columns("LastUpdateUserID")
             Me.columnLastUpdateTime = MyBase.Columns("LastUpdateTime")
+            Me.columnProjectHaifuKijunCode = MyBase.Columns("ProjectHaifuKijunCode")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1200,7 +1211,7 @@ Partial Public Class CmmZaiKomonsakiBumonInfoData
             MyBase.Columns.Add(Me.columnBumonLevel)
             Me.columnParentBumonNaibuID = New Global.System.Data.DataColumn("ParentBumonNaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnParentBumonNaibuID)
-            Me.columnJigyoKbn = New Global.System.Data.DataColumn("JigyoKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnJigyoKbn = New Global.System.Data.DataColumn("JigyoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnJigyoKbn)
             Me.columnBumonName = New Global.System.Data.DataColumn("BumonName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBumonName)
@@ -1330,6 +1341,8 @@ Partial Public Class CmmZaiKomonsakiBumonInfoData
             MyBase.Columns.Add(Me.columnLastUpdateUserID)
             Me.columnLastUpdateTime = New Global.System.Data.DataColumn("LastUpdateTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLastUpdateTime)
+            Me.columnProjectHaifuKijunCode = New Global.System.Data.DataColumn("ProjectHaifuKijunCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProjectHaifuKijunCode)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnJimushoID, Me.columnNaibuID, Me.columnBumonNaibuID}, true))
             Me.columnJimushoID.AllowDBNull = false
             Me.columnNaibuID.AllowDBNull = false
@@ -1665,10 +1678,10 @@ Partial Public Class CmmZaiKomonsakiBumonInfoData
             End Set
         End Property
         
-        Public Property JigyoKbn() As Integer
+        Public Property JigyoKbn() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_CmmZaiKomonsakiBumonInfo.JigyoKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_CmmZaiKomonsakiBumonInfo.JigyoKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_CmmZaiKomonsakiBumonInfo' にある列 'JigyoKbn' の値は DBNull です。", e)
                 End Try
@@ -3216,6 +3229,30 @@ Partial Public Class CmmZaiKomonsakiBumonInfoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NProjectHaifuKijunCode() As Object
+            Get
+                Return Me(Me.tableM_CmmZaiKomonsakiBumonInfo.ProjectHaifuKijunCodeColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_CmmZaiKomonsakiBumonInfo.ProjectHaifuKijunCodeColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property ProjectHaifuKijunCode() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_CmmZaiKomonsakiBumonInfo.ProjectHaifuKijunCodeColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_CmmZaiKomonsakiBumonInfo' にある列 'ProjectHaifuKijunCode' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_CmmZaiKomonsakiBumonInfo.ProjectHaifuKijunCodeColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsBumonCodeNull() As Boolean
             Return Me.IsNull(Me.tableM_CmmZaiKomonsakiBumonInfo.BumonCodeColumn.ColumnName)
         End Function
@@ -4052,6 +4089,18 @@ Partial Public Class CmmZaiKomonsakiBumonInfoData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetLastUpdateTimeNull()
             Me(Me.tableM_CmmZaiKomonsakiBumonInfo.LastUpdateTimeColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsProjectHaifuKijunCodeNull() As Boolean
+            Return Me.IsNull(Me.tableM_CmmZaiKomonsakiBumonInfo.ProjectHaifuKijunCodeColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetProjectHaifuKijunCodeNull()
+            Me(Me.tableM_CmmZaiKomonsakiBumonInfo.ProjectHaifuKijunCodeColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

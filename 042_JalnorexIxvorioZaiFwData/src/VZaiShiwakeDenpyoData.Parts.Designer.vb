@@ -513,6 +513,10 @@ Partial Public Class VZaiShiwakeDenpyoData
         
         Private columnKashiSeikyuControlKbn As Global.System.Data.DataColumn
         
+        Private columnFintechKey As Global.System.Data.DataColumn
+        
+        Private columnTorihikisakiNaibuID As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -520,7 +524,17 @@ Partial Public Class VZaiShiwakeDenpyoData
             Me.TableName = "V_ZaiShiwakeDenpyo"
             Me.BeginInit
             Me.InitClass
+            Me.InitClassRest
             Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClassRest()
+            Me.columnFintechKey = New Global.System.Data.DataColumn("FintechKey", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFintechKey)
+            Me.columnTorihikisakiNaibuID = New Global.System.Data.DataColumn("TorihikisakiNaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTorihikisakiNaibuID)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1531,10 +1545,84 @@ Partial Public Class VZaiShiwakeDenpyoData
                 Return Me.columnKashiSeikyuControlKbn
             End Get
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FintechKeyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFintechKey
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TorihikisakiNaibuIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTorihikisakiNaibuID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Function AddV_ZaiShiwakeDenpyoRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal SerialNumber As Integer, ByVal DeleteKbn As Boolean, ByVal KessanKbn As String, ByVal NaibuTorihikiKbn As Boolean, ByVal InputSortNumber As Integer, ByVal DenpyoNumber As Integer, ByVal DenpyoDate As Date, ByVal KariKamokuNaibuID As Integer, ByVal KariHojoNaibuID As Integer, ByVal KariBumonNaibuID As Integer, ByVal KariKingaku As Decimal, ByVal KariHasseigaku As Decimal, ByVal KariKariUkeShohizei As Decimal, ByVal KariKariBaraiShohizei As Decimal, ByVal KariInputKbn As String, ByVal KariZeiritsuKbn As String, ByVal KariKazeiKbn As Integer, ByVal KariSeikyuKbn As String, ByVal KashiKamokuNaibuID As Integer, ByVal KashiHojoNaibuID As Integer, ByVal KashiBumonNaibuID As Integer, ByVal KashiKingaku As Decimal, ByVal KashiHasseigaku As Decimal, ByVal KashiKariUkeShohizei As Decimal, ByVal KashiKariBaraiShohizei As Decimal, ByVal KashiInputKbn As String, ByVal KashiZeiritsuKbn As String, ByVal KashiKazeiKbn As Integer, ByVal KashiSeikyuKbn As String, ByVal Kingaku As Decimal, ByVal Tekiyo As String, ByVal KakuninMarkNaibuID As String, ByVal InputStyleKbn As String, ByVal ModeKbn As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date, ByVal TokureiName As String, ByVal IsZeigakuOverWrite As Boolean, ByVal IsZeigakuDenpyoOmit As Boolean, ByVal IsZeinukiSeparation As Boolean, ByVal KariSearchCode As String, ByVal KashiSearchCode As String, ByVal KariKamokuCode As Integer, ByVal KariKamokuCodeChar As String, ByVal KariKamokuName As String, ByVal KariHyojiName As String, ByVal KariHojoShiyoKbn As Boolean, ByVal KariSpaceHojoShiyoKbn As Boolean, ByVal KariBumonShiyoKbn As Boolean, ByVal KariProjectShiyoKbn As Boolean, ByVal KariKariKashiKbn As String, ByVal KariYosoKbn As String, ByVal KariHojoCode As String, ByVal KariHojoName As String, ByVal KariHojoHyojiName As String, ByVal KariBumonCode As String, ByVal KariBumonName As String, ByVal KariKyotsuhiBumon As String, ByVal KariInputKbnName1 As String, ByVal KariInputKbnName2 As String, ByVal KariInputKbnName3 As String, ByVal KariZeiritsu As Decimal, ByVal KariZeiritsuName As String, ByVal KariKazeiKbnName1 As String, ByVal KariKazeiKbnName2 As String, ByVal KariKazeiKbnName3 As String, ByVal KariKazeiYukoKbn As Boolean, ByVal KariSeikyuYukoKbn As Boolean, ByVal KariSeikyuKbnCode As Integer, ByVal KariSeikyuKbnName As String, ByVal KariSeikyuKbnName2 As String, ByVal KariSeikyuKbnName3 As String, ByVal KashiKamokuCode As Integer, ByVal KashiKamokuCodeChar As String, ByVal KashiKamokuName As String, ByVal KashiHyojiName As String, ByVal KashiHojoShiyoKbn As Boolean, ByVal KashiSpaceHojoShiyoKbn As Boolean, ByVal KashiBumonShiyoKbn As Boolean, ByVal KashiProjectShiyoKbn As Boolean, ByVal KashiKariKashiKbn As String, ByVal KashiYosoKbn As String, ByVal KashiHojoCode As String, ByVal KashiHojoName As String, ByVal KashiHojoHyojiName As String, ByVal KashiBumonCode As String, ByVal KashiBumonName As String, ByVal KashiKyotsuhiBumon As String, ByVal KashiInputKbnName1 As String, ByVal KashiInputKbnName2 As String, ByVal KashiInputKbnName3 As String, ByVal KashiZeiritsu As Decimal, ByVal KashiZeiritsuName As String, ByVal KashiKazeiKbnName1 As String, ByVal KashiKazeiKbnName2 As String, ByVal KashiKazeiKbnName3 As String, ByVal KashiKazeiYukoKbn As Boolean, ByVal KashiSeikyuYukoKbn As Boolean, ByVal KashiSeikyuKbnCode As Integer, ByVal KashiSeikyuKbnName As String, ByVal KashiSeikyuKbnName2 As String, ByVal KashiSeikyuKbnName3 As String, ByVal FusenTitle As String, ByVal FusenText As String, ByVal FusenColorKbn As Integer, ByVal FusenColorKbnName As String, ByVal KakuninMarkName As String, ByVal ShohizeiTorihikiKbn As String, ByVal ZeikomiKingaku As Decimal, ByVal ShohizeiKingaku As Decimal, ByVal OutputKariKingaku As Decimal, ByVal OutputKashiKingaku As Decimal, ByVal OutputKariShohizeigaku As Decimal, ByVal OutputKashiShohizeigaku As Decimal, ByVal IsMenzei As Boolean, ByVal KariTotalSeifuKbn As String, ByVal KashiTotalSeifuKbn As String, ByVal ShirekojoAnbunKbn As Boolean, ByVal KariSeikyuControlKbn As String, ByVal KashiSeikyuControlKbn As String, ByVal FintechKey As String, ByVal TorihikisakiNaibuID As Integer) As V_ZaiShiwakeDenpyoRow
+            Dim rowV_ZaiShiwakeDenpyoRow As V_ZaiShiwakeDenpyoRow = CType(Me.NewRow,V_ZaiShiwakeDenpyoRow)
+            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, NaibuTorihikiKbn, InputSortNumber, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariBumonNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, KashiKamokuNaibuID, KashiHojoNaibuID, KashiBumonNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, KakuninMarkNaibuID, InputStyleKbn, ModeKbn, RowVersion, LastUpdateUserID, LastUpdateTime, TokureiName, IsZeigakuOverWrite, IsZeigakuDenpyoOmit, IsZeinukiSeparation, KariSearchCode, KashiSearchCode, KariKamokuCode, KariKamokuCodeChar, KariKamokuName, KariHyojiName, KariHojoShiyoKbn, KariSpaceHojoShiyoKbn, KariBumonShiyoKbn, KariProjectShiyoKbn, KariKariKashiKbn, KariYosoKbn, KariHojoCode, KariHojoName, KariHojoHyojiName, KariBumonCode, KariBumonName, KariKyotsuhiBumon, KariInputKbnName1, KariInputKbnName2, KariInputKbnName3, KariZeiritsu, KariZeiritsuName, KariKazeiKbnName1, KariKazeiKbnName2, KariKazeiKbnName3, KariKazeiYukoKbn, KariSeikyuYukoKbn, KariSeikyuKbnCode, KariSeikyuKbnName, KariSeikyuKbnName2, KariSeikyuKbnName3, KashiKamokuCode, KashiKamokuCodeChar, KashiKamokuName, KashiHyojiName, KashiHojoShiyoKbn, KashiSpaceHojoShiyoKbn, KashiBumonShiyoKbn, KashiProjectShiyoKbn, KashiKariKashiKbn, KashiYosoKbn, KashiHojoCode, KashiHojoName, KashiHojoHyojiName, KashiBumonCode, KashiBumonName, KashiKyotsuhiBumon, KashiInputKbnName1, KashiInputKbnName2, KashiInputKbnName3, KashiZeiritsu, KashiZeiritsuName, KashiKazeiKbnName1, KashiKazeiKbnName2, KashiKazeiKbnName3, KashiKazeiYukoKbn, KashiSeikyuYukoKbn, KashiSeikyuKbnCode, KashiSeikyuKbnName, KashiSeikyuKbnName2, KashiSeikyuKbnName3, FusenTitle, FusenText, FusenColorKbn, FusenColorKbnName, KakuninMarkName, ShohizeiTorihikiKbn, ZeikomiKingaku, ShohizeiKingaku, OutputKariKingaku, OutputKashiKingaku, OutputKariShohizeigaku, OutputKashiShohizeigaku, IsMenzei, KariTotalSeifuKbn, KashiTotalSeifuKbn, ShirekojoAnbunKbn, KariSeikyuControlKbn, KashiSeikyuControlKbn, FintechKey, TorihikisakiNaibuID}
+            rowV_ZaiShiwakeDenpyoRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowV_ZaiShiwakeDenpyoRow)
+            Return rowV_ZaiShiwakeDenpyoRow
+        End Function
     End Class
     
     Partial Public Class V_ZaiShiwakeDenpyoRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NFintechKey() As Object
+            Get
+                Return Me(Me.tableV_ZaiShiwakeDenpyo.FintechKeyColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableV_ZaiShiwakeDenpyo.FintechKeyColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property FintechKey() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableV_ZaiShiwakeDenpyo.FintechKeyColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'V_ZaiShiwakeDenpyo' にある列 'FintechKey' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableV_ZaiShiwakeDenpyo.FintechKeyColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NTorihikisakiNaibuID() As Object
+            Get
+                Return Me(Me.tableV_ZaiShiwakeDenpyo.TorihikisakiNaibuIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableV_ZaiShiwakeDenpyo.TorihikisakiNaibuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property TorihikisakiNaibuID() As Integer
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableV_ZaiShiwakeDenpyo.TorihikisakiNaibuIDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'V_ZaiShiwakeDenpyo' にある列 'TorihikisakiNaibuID' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableV_ZaiShiwakeDenpyo.TorihikisakiNaibuIDColumn.ColumnName) = value
+            End Set
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -2884,6 +2972,30 @@ Partial Public Class VZaiShiwakeDenpyoData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetKashiSeikyuControlKbnNull()
             Me(Me.tableV_ZaiShiwakeDenpyo.KashiSeikyuControlKbnColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsFintechKeyNull() As Boolean
+            Return Me.IsNull(Me.tableV_ZaiShiwakeDenpyo.FintechKeyColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetFintechKeyNull()
+            Me(Me.tableV_ZaiShiwakeDenpyo.FintechKeyColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsTorihikisakiNaibuIDNull() As Boolean
+            Return Me.IsNull(Me.tableV_ZaiShiwakeDenpyo.TorihikisakiNaibuIDColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetTorihikisakiNaibuIDNull()
+            Me(Me.tableV_ZaiShiwakeDenpyo.TorihikisakiNaibuIDColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

@@ -427,6 +427,8 @@ Partial Public Class VZaiShiwakeJishoMeisaiData
         
         Private columnInputStyleKbn As Global.System.Data.DataColumn
         
+        Private columnTorihikisakiCode As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -434,7 +436,15 @@ Partial Public Class VZaiShiwakeJishoMeisaiData
             Me.TableName = "V_ZaiShiwakeJishoMeisai"
             Me.BeginInit
             Me.InitClass
+            Me.InitClassRest
             Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClassRest()
+            Me.columnTorihikisakiCode = New Global.System.Data.DataColumn("TorihikisakiCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTorihikisakiCode)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1079,6 +1089,14 @@ Partial Public Class VZaiShiwakeJishoMeisaiData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TorihikisakiCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTorihikisakiCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -1115,9 +1133,9 @@ Partial Public Class VZaiShiwakeJishoMeisaiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddV_ZaiShiwakeJishoMeisaiRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal JishoID As Integer, ByVal JishoCode As String, ByVal TorihikiTekiyoName As String, ByVal TorihikiTekiyoNameFurigana As String, ByVal MeisaiID As Integer, ByVal KariKamokuNaibuID As Integer, ByVal KariHojoNaibuID As Integer, ByVal KariBumonNaibuID As Integer, ByVal KariInputKbn As String, ByVal KariZeiritsuKbn As String, ByVal KariKazeiKbn As Integer, ByVal KariSeikyuKbn As String, ByVal KashiKamokuNaibuID As Integer, ByVal KashiHojoNaibuID As Integer, ByVal KashiBumonNaibuID As Integer, ByVal KashiInputKbn As String, ByVal KashiZeiritsuKbn As String, ByVal KashiKazeiKbn As Integer, ByVal KashiSeikyuKbn As String, ByVal Kingaku As Decimal, ByVal ShohizeiKingaku As Decimal, ByVal Tekiyo As String, ByVal TokureiName As String, ByVal IsZeigakuOverWrite As Boolean, ByVal IsZeigakuDenpyoOmit As Boolean, ByVal InvoiceNumber As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date, ByVal KariKamokuCode As Integer, ByVal KariKamokuCodeChar As String, ByVal KariKamokuName As String, ByVal KariHojoShiyoKbn As Boolean, ByVal KariHojoCode As String, ByVal KariHojoName As String, ByVal KariBumonCode As String, ByVal KariBumonName As String, ByVal KariInputKbnName1 As String, ByVal KariInputKbnName2 As String, ByVal KariInputKbnName3 As String, ByVal KariZeiritsu As Decimal, ByVal KariZeiritsuName As String, ByVal KariZeiritsuReplaceName As String, ByVal KariKazeiKbnName1 As String, ByVal KariKazeiKbnName2 As String, ByVal KariSeikyuKbnCode As Integer, ByVal KariSeikyuKbnName As String, ByVal KariSeikyuKbnName2 As String, ByVal KariSeikyuKbnName3 As String, ByVal KariBumonShiyoKbn As Boolean, ByVal KashiKamokuCode As Integer, ByVal KashiKamokuCodeChar As String, ByVal KashiKamokuName As String, ByVal KashiHojoShiyoKbn As Boolean, ByVal KashiHojoCode As String, ByVal KashiHojoName As String, ByVal KashiBumonCode As String, ByVal KashiBumonName As String, ByVal KashiInputKbnName1 As String, ByVal KashiInputKbnName2 As String, ByVal KashiInputKbnName3 As String, ByVal KashiZeiritsu As Decimal, ByVal KashiZeiritsuName As String, ByVal KashiZeiritsuReplaceName As String, ByVal KashiKazeiKbnName1 As String, ByVal KashiKazeiKbnName2 As String, ByVal KashiSeikyuKbnCode As Integer, ByVal KashiSeikyuKbnName As String, ByVal KashiSeikyuKbnName2 As String, ByVal KashiSeikyuKbnName3 As String, ByVal KashiBumonShiyoKbn As Boolean, ByVal ShohizeiTorihikiKbn As String, ByVal KessanKbn As String, ByVal NaibuTorihikiKbn As Boolean, ByVal InputStyleKbn As String) As V_ZaiShiwakeJishoMeisaiRow
+        Public Overloads Function AddV_ZaiShiwakeJishoMeisaiRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal JishoID As Integer, ByVal JishoCode As String, ByVal TorihikiTekiyoName As String, ByVal TorihikiTekiyoNameFurigana As String, ByVal MeisaiID As Integer, ByVal KariKamokuNaibuID As Integer, ByVal KariHojoNaibuID As Integer, ByVal KariBumonNaibuID As Integer, ByVal KariInputKbn As String, ByVal KariZeiritsuKbn As String, ByVal KariKazeiKbn As Integer, ByVal KariSeikyuKbn As String, ByVal KashiKamokuNaibuID As Integer, ByVal KashiHojoNaibuID As Integer, ByVal KashiBumonNaibuID As Integer, ByVal KashiInputKbn As String, ByVal KashiZeiritsuKbn As String, ByVal KashiKazeiKbn As Integer, ByVal KashiSeikyuKbn As String, ByVal Kingaku As Decimal, ByVal ShohizeiKingaku As Decimal, ByVal Tekiyo As String, ByVal TokureiName As String, ByVal IsZeigakuOverWrite As Boolean, ByVal IsZeigakuDenpyoOmit As Boolean, ByVal InvoiceNumber As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date, ByVal KariKamokuCode As Integer, ByVal KariKamokuCodeChar As String, ByVal KariKamokuName As String, ByVal KariHojoShiyoKbn As Boolean, ByVal KariHojoCode As String, ByVal KariHojoName As String, ByVal KariBumonCode As String, ByVal KariBumonName As String, ByVal KariInputKbnName1 As String, ByVal KariInputKbnName2 As String, ByVal KariInputKbnName3 As String, ByVal KariZeiritsu As Decimal, ByVal KariZeiritsuName As String, ByVal KariZeiritsuReplaceName As String, ByVal KariKazeiKbnName1 As String, ByVal KariKazeiKbnName2 As String, ByVal KariSeikyuKbnCode As Integer, ByVal KariSeikyuKbnName As String, ByVal KariSeikyuKbnName2 As String, ByVal KariSeikyuKbnName3 As String, ByVal KariBumonShiyoKbn As Boolean, ByVal KashiKamokuCode As Integer, ByVal KashiKamokuCodeChar As String, ByVal KashiKamokuName As String, ByVal KashiHojoShiyoKbn As Boolean, ByVal KashiHojoCode As String, ByVal KashiHojoName As String, ByVal KashiBumonCode As String, ByVal KashiBumonName As String, ByVal KashiInputKbnName1 As String, ByVal KashiInputKbnName2 As String, ByVal KashiInputKbnName3 As String, ByVal KashiZeiritsu As Decimal, ByVal KashiZeiritsuName As String, ByVal KashiZeiritsuReplaceName As String, ByVal KashiKazeiKbnName1 As String, ByVal KashiKazeiKbnName2 As String, ByVal KashiSeikyuKbnCode As Integer, ByVal KashiSeikyuKbnName As String, ByVal KashiSeikyuKbnName2 As String, ByVal KashiSeikyuKbnName3 As String, ByVal KashiBumonShiyoKbn As Boolean, ByVal ShohizeiTorihikiKbn As String, ByVal KessanKbn As String, ByVal NaibuTorihikiKbn As Boolean, ByVal InputStyleKbn As String, ByVal TorihikisakiCode As String) As V_ZaiShiwakeJishoMeisaiRow
             Dim rowV_ZaiShiwakeJishoMeisaiRow As V_ZaiShiwakeJishoMeisaiRow = CType(Me.NewRow,V_ZaiShiwakeJishoMeisaiRow)
-            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, JishoID, JishoCode, TorihikiTekiyoName, TorihikiTekiyoNameFurigana, MeisaiID, KariKamokuNaibuID, KariHojoNaibuID, KariBumonNaibuID, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, KashiKamokuNaibuID, KashiHojoNaibuID, KashiBumonNaibuID, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, ShohizeiKingaku, Tekiyo, TokureiName, IsZeigakuOverWrite, IsZeigakuDenpyoOmit, InvoiceNumber, RowVersion, LastUpdateUserID, LastUpdateTime, KariKamokuCode, KariKamokuCodeChar, KariKamokuName, KariHojoShiyoKbn, KariHojoCode, KariHojoName, KariBumonCode, KariBumonName, KariInputKbnName1, KariInputKbnName2, KariInputKbnName3, KariZeiritsu, KariZeiritsuName, KariZeiritsuReplaceName, KariKazeiKbnName1, KariKazeiKbnName2, KariSeikyuKbnCode, KariSeikyuKbnName, KariSeikyuKbnName2, KariSeikyuKbnName3, KariBumonShiyoKbn, KashiKamokuCode, KashiKamokuCodeChar, KashiKamokuName, KashiHojoShiyoKbn, KashiHojoCode, KashiHojoName, KashiBumonCode, KashiBumonName, KashiInputKbnName1, KashiInputKbnName2, KashiInputKbnName3, KashiZeiritsu, KashiZeiritsuName, KashiZeiritsuReplaceName, KashiKazeiKbnName1, KashiKazeiKbnName2, KashiSeikyuKbnCode, KashiSeikyuKbnName, KashiSeikyuKbnName2, KashiSeikyuKbnName3, KashiBumonShiyoKbn, ShohizeiTorihikiKbn, KessanKbn, NaibuTorihikiKbn, InputStyleKbn}
+            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, JishoID, JishoCode, TorihikiTekiyoName, TorihikiTekiyoNameFurigana, MeisaiID, KariKamokuNaibuID, KariHojoNaibuID, KariBumonNaibuID, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, KashiKamokuNaibuID, KashiHojoNaibuID, KashiBumonNaibuID, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, ShohizeiKingaku, Tekiyo, TokureiName, IsZeigakuOverWrite, IsZeigakuDenpyoOmit, InvoiceNumber, RowVersion, LastUpdateUserID, LastUpdateTime, KariKamokuCode, KariKamokuCodeChar, KariKamokuName, KariHojoShiyoKbn, KariHojoCode, KariHojoName, KariBumonCode, KariBumonName, KariInputKbnName1, KariInputKbnName2, KariInputKbnName3, KariZeiritsu, KariZeiritsuName, KariZeiritsuReplaceName, KariKazeiKbnName1, KariKazeiKbnName2, KariSeikyuKbnCode, KariSeikyuKbnName, KariSeikyuKbnName2, KariSeikyuKbnName3, KariBumonShiyoKbn, KashiKamokuCode, KashiKamokuCodeChar, KashiKamokuName, KashiHojoShiyoKbn, KashiHojoCode, KashiHojoName, KashiBumonCode, KashiBumonName, KashiInputKbnName1, KashiInputKbnName2, KashiInputKbnName3, KashiZeiritsu, KashiZeiritsuName, KashiZeiritsuReplaceName, KashiKazeiKbnName1, KashiKazeiKbnName2, KashiSeikyuKbnCode, KashiSeikyuKbnName, KashiSeikyuKbnName2, KashiSeikyuKbnName3, KashiBumonShiyoKbn, ShohizeiTorihikiKbn, KessanKbn, NaibuTorihikiKbn, InputStyleKbn, TorihikisakiCode}
             rowV_ZaiShiwakeJishoMeisaiRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowV_ZaiShiwakeJishoMeisaiRow)
             Return rowV_ZaiShiwakeJishoMeisaiRow
@@ -1140,6 +1158,30 @@ Partial Public Class VZaiShiwakeJishoMeisaiData
     
     Partial Public Class V_ZaiShiwakeJishoMeisaiRow
         Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NTorihikisakiCode() As Object
+            Get
+                Return Me(Me.tableV_ZaiShiwakeJishoMeisai.TorihikisakiCodeColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableV_ZaiShiwakeJishoMeisai.TorihikisakiCodeColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property TorihikisakiCode() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableV_ZaiShiwakeJishoMeisai.TorihikisakiCodeColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'V_ZaiShiwakeJishoMeisai' にある列 'TorihikisakiCode' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableV_ZaiShiwakeJishoMeisai.TorihikisakiCodeColumn.ColumnName) = value
+            End Set
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -1925,6 +1967,18 @@ Partial Public Class VZaiShiwakeJishoMeisaiData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetInputStyleKbnNull()
             Me(Me.tableV_ZaiShiwakeJishoMeisai.InputStyleKbnColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsTorihikisakiCodeNull() As Boolean
+            Return Me.IsNull(Me.tableV_ZaiShiwakeJishoMeisai.TorihikisakiCodeColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetTorihikisakiCodeNull()
+            Me(Me.tableV_ZaiShiwakeJishoMeisai.TorihikisakiCodeColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

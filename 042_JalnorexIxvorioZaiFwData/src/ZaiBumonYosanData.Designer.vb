@@ -555,6 +555,12 @@ Partial Public Class ZaiBumonYosanData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByJimushoIDNaibuIDBumonNaibuIDKamokuNaibuIDKiKbn(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal BumonNaibuID As Integer, ByVal KamokuNaibuID As Integer, ByVal KiKbn As String) As M_ZaiBumonYosanRow
+            Return CType(Me.Rows.Find(New Object() {JimushoID, NaibuID, BumonNaibuID, KamokuNaibuID, KiKbn}),M_ZaiBumonYosanRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As M_ZaiBumonYosanDataTable = CType(MyBase.Clone,M_ZaiBumonYosanDataTable)
             cln.InitVars
@@ -635,6 +641,12 @@ Partial Public Class ZaiBumonYosanData
             MyBase.Columns.Add(Me.columnYosanGaku11)
             Me.columnYosanGaku12 = New Global.System.Data.DataColumn("YosanGaku12", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnYosanGaku12)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnJimushoID, Me.columnNaibuID, Me.columnBumonNaibuID, Me.columnKamokuNaibuID, Me.columnKiKbn}, true))
+            Me.columnJimushoID.AllowDBNull = false
+            Me.columnNaibuID.AllowDBNull = false
+            Me.columnBumonNaibuID.AllowDBNull = false
+            Me.columnKamokuNaibuID.AllowDBNull = false
+            Me.columnKiKbn.AllowDBNull = false
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -788,11 +800,7 @@ Partial Public Class ZaiBumonYosanData
         
         Public Property JimushoID() As String
             Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiBumonYosan.JimushoIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiBumonYosan' にある列 'JimushoID' の値は DBNull です。", e)
-                End Try
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiBumonYosan.JimushoIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_ZaiBumonYosan.JimushoIDColumn.ColumnName) = value
@@ -812,11 +820,7 @@ Partial Public Class ZaiBumonYosanData
         
         Public Property NaibuID() As Integer
             Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonYosan.NaibuIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiBumonYosan' にある列 'NaibuID' の値は DBNull です。", e)
-                End Try
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonYosan.NaibuIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_ZaiBumonYosan.NaibuIDColumn.ColumnName) = value
@@ -836,11 +840,7 @@ Partial Public Class ZaiBumonYosanData
         
         Public Property BumonNaibuID() As Integer
             Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonYosan.BumonNaibuIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiBumonYosan' にある列 'BumonNaibuID' の値は DBNull です。", e)
-                End Try
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonYosan.BumonNaibuIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_ZaiBumonYosan.BumonNaibuIDColumn.ColumnName) = value
@@ -860,11 +860,7 @@ Partial Public Class ZaiBumonYosanData
         
         Public Property KamokuNaibuID() As Integer
             Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonYosan.KamokuNaibuIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiBumonYosan' にある列 'KamokuNaibuID' の値は DBNull です。", e)
-                End Try
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonYosan.KamokuNaibuIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_ZaiBumonYosan.KamokuNaibuIDColumn.ColumnName) = value
@@ -884,11 +880,7 @@ Partial Public Class ZaiBumonYosanData
         
         Public Property KiKbn() As String
             Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiBumonYosan.KiKbnColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiBumonYosan' にある列 'KiKbn' の値は DBNull です。", e)
-                End Try
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiBumonYosan.KiKbnColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_ZaiBumonYosan.KiKbnColumn.ColumnName) = value
@@ -1254,66 +1246,6 @@ Partial Public Class ZaiBumonYosanData
                 Me(Me.tableM_ZaiBumonYosan.YosanGaku12Column.ColumnName) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsJimushoIDNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiBumonYosan.JimushoIDColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetJimushoIDNull()
-            Me(Me.tableM_ZaiBumonYosan.JimushoIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsNaibuIDNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiBumonYosan.NaibuIDColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetNaibuIDNull()
-            Me(Me.tableM_ZaiBumonYosan.NaibuIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsBumonNaibuIDNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiBumonYosan.BumonNaibuIDColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetBumonNaibuIDNull()
-            Me(Me.tableM_ZaiBumonYosan.BumonNaibuIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsKamokuNaibuIDNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiBumonYosan.KamokuNaibuIDColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetKamokuNaibuIDNull()
-            Me(Me.tableM_ZaiBumonYosan.KamokuNaibuIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsKiKbnNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiBumonYosan.KiKbnColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetKiKbnNull()
-            Me(Me.tableM_ZaiBumonYosan.KiKbnColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

@@ -301,6 +301,28 @@ Partial Public Class ZaiChohyoOrderGenponData
         
         Private columnLastUpdateTime As Global.System.Data.DataColumn
         
+        Private columnShiteiNameM As Global.System.Data.DataColumn
+        
+        Private columnShiteiHyojiNameM As Global.System.Data.DataColumn
+        
+        Private columnSeifuKbn As Global.System.Data.DataColumn
+        
+        Private columnKingakuKakkoKbn As Global.System.Data.DataColumn
+        
+        Private columnKasenKbn As Global.System.Data.DataColumn
+        
+        Private columnHasseiHyogenKbn As Global.System.Data.DataColumn
+        
+        Private columnZeroOutputKbn As Global.System.Data.DataColumn
+        
+        Private columnCodeOutputKbn As Global.System.Data.DataColumn
+        
+        Private columnKingakuOutputKbn As Global.System.Data.DataColumn
+        
+        Private columnHaichiKbn As Global.System.Data.DataColumn
+        
+        Private columnNameOutPutPos As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -449,6 +471,94 @@ Partial Public Class ZaiChohyoOrderGenponData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ShiteiNameMColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShiteiNameM
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ShiteiHyojiNameMColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShiteiHyojiNameM
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SeifuKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSeifuKbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KingakuKakkoKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKingakuKakkoKbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KasenKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKasenKbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HasseiHyogenKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHasseiHyogenKbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ZeroOutputKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZeroOutputKbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CodeOutputKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodeOutputKbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KingakuOutputKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKingakuOutputKbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HaichiKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHaichiKbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NameOutPutPosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNameOutPutPos
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -485,9 +595,9 @@ Partial Public Class ZaiChohyoOrderGenponData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiChohyoOrderGenponRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal KamokuTaikeiNaibuID As Integer, ByVal ChohyoNumber As Integer, ByVal HyoKbn As Integer, ByVal Renban As Integer, ByVal NameKbn As String, ByVal ShiteiNameP As String, ByVal ShiteiHyojiNameH As String, ByVal ShiteiHyojiNameP As String, ByVal NameKakkoKbn As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiChohyoOrderGenponRow
+        Public Overloads Function AddM_ZaiChohyoOrderGenponRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal KamokuTaikeiNaibuID As Integer, ByVal ChohyoNumber As Integer, ByVal HyoKbn As Integer, ByVal Renban As Integer, ByVal NameKbn As String, ByVal ShiteiNameP As String, ByVal ShiteiHyojiNameH As String, ByVal ShiteiHyojiNameP As String, ByVal NameKakkoKbn As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date, ByVal ShiteiNameM As String, ByVal ShiteiHyojiNameM As String, ByVal SeifuKbn As String, ByVal KingakuKakkoKbn As String, ByVal KasenKbn As String, ByVal HasseiHyogenKbn As String, ByVal ZeroOutputKbn As String, ByVal CodeOutputKbn As String, ByVal KingakuOutputKbn As Boolean, ByVal HaichiKbn As String, ByVal NameOutPutPos As Integer) As M_ZaiChohyoOrderGenponRow
             Dim rowM_ZaiChohyoOrderGenponRow As M_ZaiChohyoOrderGenponRow = CType(Me.NewRow,M_ZaiChohyoOrderGenponRow)
-            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, KamokuTaikeiNaibuID, ChohyoNumber, HyoKbn, Renban, NameKbn, ShiteiNameP, ShiteiHyojiNameH, ShiteiHyojiNameP, NameKakkoKbn, RowVersion, LastUpdateUserID, LastUpdateTime}
+            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, KamokuTaikeiNaibuID, ChohyoNumber, HyoKbn, Renban, NameKbn, ShiteiNameP, ShiteiHyojiNameH, ShiteiHyojiNameP, NameKakkoKbn, RowVersion, LastUpdateUserID, LastUpdateTime, ShiteiNameM, ShiteiHyojiNameM, SeifuKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, NameOutPutPos}
             rowM_ZaiChohyoOrderGenponRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowM_ZaiChohyoOrderGenponRow)
             Return rowM_ZaiChohyoOrderGenponRow
@@ -524,6 +634,17 @@ Partial Public Class ZaiChohyoOrderGenponData
             Me.columnRowVersion = MyBase.Columns("RowVersion")
             Me.columnLastUpdateUserID = MyBase.Columns("LastUpdateUserID")
             Me.columnLastUpdateTime = MyBase.Columns("LastUpdateTime")
+            Me.columnShiteiNameM = MyBase.Columns("ShiteiNameM")
+            Me.columnShiteiHyojiNameM = MyBase.Columns("ShiteiHyojiNameM")
+            Me.columnSeifuKbn = MyBase.Columns("SeifuKbn")
+            Me.columnKingakuKakkoKbn = MyBase.Columns("KingakuKakkoKbn")
+            Me.columnKasenKbn = MyBase.Columns("KasenKbn")
+            Me.columnHasseiHyogenKbn = MyBase.Columns("HasseiHyogenKbn")
+            Me.columnZeroOutputKbn = MyBase.Columns("ZeroOutputKbn")
+            Me.columnCodeOutputKbn = MyBase.Columns("CodeOutputKbn")
+            Me.columnKingakuOutputKbn = MyBase.Columns("KingakuOutputKbn")
+            Me.columnHaichiKbn = MyBase.Columns("HaichiKbn")
+            Me.columnNameOutPutPos = MyBase.Columns("NameOutPutPos")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -557,6 +678,28 @@ Partial Public Class ZaiChohyoOrderGenponData
             MyBase.Columns.Add(Me.columnLastUpdateUserID)
             Me.columnLastUpdateTime = New Global.System.Data.DataColumn("LastUpdateTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLastUpdateTime)
+            Me.columnShiteiNameM = New Global.System.Data.DataColumn("ShiteiNameM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShiteiNameM)
+            Me.columnShiteiHyojiNameM = New Global.System.Data.DataColumn("ShiteiHyojiNameM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShiteiHyojiNameM)
+            Me.columnSeifuKbn = New Global.System.Data.DataColumn("SeifuKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSeifuKbn)
+            Me.columnKingakuKakkoKbn = New Global.System.Data.DataColumn("KingakuKakkoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKingakuKakkoKbn)
+            Me.columnKasenKbn = New Global.System.Data.DataColumn("KasenKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKasenKbn)
+            Me.columnHasseiHyogenKbn = New Global.System.Data.DataColumn("HasseiHyogenKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHasseiHyogenKbn)
+            Me.columnZeroOutputKbn = New Global.System.Data.DataColumn("ZeroOutputKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZeroOutputKbn)
+            Me.columnCodeOutputKbn = New Global.System.Data.DataColumn("CodeOutputKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodeOutputKbn)
+            Me.columnKingakuOutputKbn = New Global.System.Data.DataColumn("KingakuOutputKbn", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKingakuOutputKbn)
+            Me.columnHaichiKbn = New Global.System.Data.DataColumn("HaichiKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHaichiKbn)
+            Me.columnNameOutPutPos = New Global.System.Data.DataColumn("NameOutPutPos", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNameOutPutPos)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1035,6 +1178,270 @@ Partial Public Class ZaiChohyoOrderGenponData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NShiteiNameM() As Object
+            Get
+                Return Me(Me.tableM_ZaiChohyoOrderGenpon.ShiteiNameMColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoOrderGenpon.ShiteiNameMColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property ShiteiNameM() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiChohyoOrderGenpon.ShiteiNameMColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiChohyoOrderGenpon' にある列 'ShiteiNameM' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoOrderGenpon.ShiteiNameMColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NShiteiHyojiNameM() As Object
+            Get
+                Return Me(Me.tableM_ZaiChohyoOrderGenpon.ShiteiHyojiNameMColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoOrderGenpon.ShiteiHyojiNameMColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property ShiteiHyojiNameM() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiChohyoOrderGenpon.ShiteiHyojiNameMColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiChohyoOrderGenpon' にある列 'ShiteiHyojiNameM' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoOrderGenpon.ShiteiHyojiNameMColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NSeifuKbn() As Object
+            Get
+                Return Me(Me.tableM_ZaiChohyoOrderGenpon.SeifuKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoOrderGenpon.SeifuKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property SeifuKbn() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiChohyoOrderGenpon.SeifuKbnColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiChohyoOrderGenpon' にある列 'SeifuKbn' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoOrderGenpon.SeifuKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKingakuKakkoKbn() As Object
+            Get
+                Return Me(Me.tableM_ZaiChohyoOrderGenpon.KingakuKakkoKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoOrderGenpon.KingakuKakkoKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KingakuKakkoKbn() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiChohyoOrderGenpon.KingakuKakkoKbnColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiChohyoOrderGenpon' にある列 'KingakuKakkoKbn' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoOrderGenpon.KingakuKakkoKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKasenKbn() As Object
+            Get
+                Return Me(Me.tableM_ZaiChohyoOrderGenpon.KasenKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoOrderGenpon.KasenKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KasenKbn() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiChohyoOrderGenpon.KasenKbnColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiChohyoOrderGenpon' にある列 'KasenKbn' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoOrderGenpon.KasenKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHasseiHyogenKbn() As Object
+            Get
+                Return Me(Me.tableM_ZaiChohyoOrderGenpon.HasseiHyogenKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoOrderGenpon.HasseiHyogenKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HasseiHyogenKbn() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiChohyoOrderGenpon.HasseiHyogenKbnColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiChohyoOrderGenpon' にある列 'HasseiHyogenKbn' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoOrderGenpon.HasseiHyogenKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZeroOutputKbn() As Object
+            Get
+                Return Me(Me.tableM_ZaiChohyoOrderGenpon.ZeroOutputKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoOrderGenpon.ZeroOutputKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property ZeroOutputKbn() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiChohyoOrderGenpon.ZeroOutputKbnColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiChohyoOrderGenpon' にある列 'ZeroOutputKbn' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoOrderGenpon.ZeroOutputKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NCodeOutputKbn() As Object
+            Get
+                Return Me(Me.tableM_ZaiChohyoOrderGenpon.CodeOutputKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoOrderGenpon.CodeOutputKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property CodeOutputKbn() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiChohyoOrderGenpon.CodeOutputKbnColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiChohyoOrderGenpon' にある列 'CodeOutputKbn' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoOrderGenpon.CodeOutputKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKingakuOutputKbn() As Object
+            Get
+                Return Me(Me.tableM_ZaiChohyoOrderGenpon.KingakuOutputKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoOrderGenpon.KingakuOutputKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KingakuOutputKbn() As Boolean
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_ZaiChohyoOrderGenpon.KingakuOutputKbnColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiChohyoOrderGenpon' にある列 'KingakuOutputKbn' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoOrderGenpon.KingakuOutputKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHaichiKbn() As Object
+            Get
+                Return Me(Me.tableM_ZaiChohyoOrderGenpon.HaichiKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoOrderGenpon.HaichiKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HaichiKbn() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiChohyoOrderGenpon.HaichiKbnColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiChohyoOrderGenpon' にある列 'HaichiKbn' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoOrderGenpon.HaichiKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNameOutPutPos() As Object
+            Get
+                Return Me(Me.tableM_ZaiChohyoOrderGenpon.NameOutPutPosColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoOrderGenpon.NameOutPutPosColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property NameOutPutPos() As Integer
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiChohyoOrderGenpon.NameOutPutPosColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiChohyoOrderGenpon' にある列 'NameOutPutPos' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiChohyoOrderGenpon.NameOutPutPosColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsJimushoIDNull() As Boolean
             Return Me.IsNull(Me.tableM_ZaiChohyoOrderGenpon.JimushoIDColumn.ColumnName)
         End Function
@@ -1199,6 +1606,138 @@ Partial Public Class ZaiChohyoOrderGenponData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetLastUpdateTimeNull()
             Me(Me.tableM_ZaiChohyoOrderGenpon.LastUpdateTimeColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsShiteiNameMNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiChohyoOrderGenpon.ShiteiNameMColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetShiteiNameMNull()
+            Me(Me.tableM_ZaiChohyoOrderGenpon.ShiteiNameMColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsShiteiHyojiNameMNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiChohyoOrderGenpon.ShiteiHyojiNameMColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetShiteiHyojiNameMNull()
+            Me(Me.tableM_ZaiChohyoOrderGenpon.ShiteiHyojiNameMColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsSeifuKbnNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiChohyoOrderGenpon.SeifuKbnColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetSeifuKbnNull()
+            Me(Me.tableM_ZaiChohyoOrderGenpon.SeifuKbnColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKingakuKakkoKbnNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiChohyoOrderGenpon.KingakuKakkoKbnColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKingakuKakkoKbnNull()
+            Me(Me.tableM_ZaiChohyoOrderGenpon.KingakuKakkoKbnColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKasenKbnNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiChohyoOrderGenpon.KasenKbnColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKasenKbnNull()
+            Me(Me.tableM_ZaiChohyoOrderGenpon.KasenKbnColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHasseiHyogenKbnNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiChohyoOrderGenpon.HasseiHyogenKbnColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHasseiHyogenKbnNull()
+            Me(Me.tableM_ZaiChohyoOrderGenpon.HasseiHyogenKbnColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZeroOutputKbnNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiChohyoOrderGenpon.ZeroOutputKbnColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZeroOutputKbnNull()
+            Me(Me.tableM_ZaiChohyoOrderGenpon.ZeroOutputKbnColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsCodeOutputKbnNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiChohyoOrderGenpon.CodeOutputKbnColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetCodeOutputKbnNull()
+            Me(Me.tableM_ZaiChohyoOrderGenpon.CodeOutputKbnColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKingakuOutputKbnNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiChohyoOrderGenpon.KingakuOutputKbnColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKingakuOutputKbnNull()
+            Me(Me.tableM_ZaiChohyoOrderGenpon.KingakuOutputKbnColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHaichiKbnNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiChohyoOrderGenpon.HaichiKbnColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHaichiKbnNull()
+            Me(Me.tableM_ZaiChohyoOrderGenpon.HaichiKbnColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNameOutPutPosNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiChohyoOrderGenpon.NameOutPutPosColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNameOutPutPosNull()
+            Me(Me.tableM_ZaiChohyoOrderGenpon.NameOutPutPosColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

@@ -455,6 +455,12 @@ Partial Public Class ZaiFintechBankFileMappingAccountData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByJimushoIDNaibuIDAccountIDDataType(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal AccountID As String, ByVal DataType As String) As M_ZaiFintechBankFileMappingAccountRow
+            Return CType(Me.Rows.Find(New Object() {JimushoID, NaibuID, AccountID, DataType}),M_ZaiFintechBankFileMappingAccountRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As M_ZaiFintechBankFileMappingAccountDataTable = CType(MyBase.Clone,M_ZaiFintechBankFileMappingAccountDataTable)
             cln.InitVars
@@ -505,6 +511,11 @@ Partial Public Class ZaiFintechBankFileMappingAccountData
             MyBase.Columns.Add(Me.columnAccountName)
             Me.columnDataType = New Global.System.Data.DataColumn("DataType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDataType)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnJimushoID, Me.columnNaibuID, Me.columnAccountID, Me.columnDataType}, true))
+            Me.columnJimushoID.AllowDBNull = false
+            Me.columnNaibuID.AllowDBNull = false
+            Me.columnAccountID.AllowDBNull = false
+            Me.columnDataType.AllowDBNull = false
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -658,11 +669,7 @@ Partial Public Class ZaiFintechBankFileMappingAccountData
         
         Public Property JimushoID() As String
             Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiFintechBankFileMappingAccount.JimushoIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiFintechBankFileMappingAccount' にある列 'JimushoID' の値は DBNull です。", e)
-                End Try
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiFintechBankFileMappingAccount.JimushoIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_ZaiFintechBankFileMappingAccount.JimushoIDColumn.ColumnName) = value
@@ -682,11 +689,7 @@ Partial Public Class ZaiFintechBankFileMappingAccountData
         
         Public Property NaibuID() As Integer
             Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiFintechBankFileMappingAccount.NaibuIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiFintechBankFileMappingAccount' にある列 'NaibuID' の値は DBNull です。", e)
-                End Try
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiFintechBankFileMappingAccount.NaibuIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_ZaiFintechBankFileMappingAccount.NaibuIDColumn.ColumnName) = value
@@ -826,11 +829,7 @@ Partial Public Class ZaiFintechBankFileMappingAccountData
         
         Public Property AccountID() As String
             Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiFintechBankFileMappingAccount.AccountIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiFintechBankFileMappingAccount' にある列 'AccountID' の値は DBNull です。", e)
-                End Try
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiFintechBankFileMappingAccount.AccountIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_ZaiFintechBankFileMappingAccount.AccountIDColumn.ColumnName) = value
@@ -874,40 +873,12 @@ Partial Public Class ZaiFintechBankFileMappingAccountData
         
         Public Property DataType() As String
             Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiFintechBankFileMappingAccount.DataTypeColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiFintechBankFileMappingAccount' にある列 'DataType' の値は DBNull です。", e)
-                End Try
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiFintechBankFileMappingAccount.DataTypeColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_ZaiFintechBankFileMappingAccount.DataTypeColumn.ColumnName) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsJimushoIDNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiFintechBankFileMappingAccount.JimushoIDColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetJimushoIDNull()
-            Me(Me.tableM_ZaiFintechBankFileMappingAccount.JimushoIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsNaibuIDNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiFintechBankFileMappingAccount.NaibuIDColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetNaibuIDNull()
-            Me(Me.tableM_ZaiFintechBankFileMappingAccount.NaibuIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -971,18 +942,6 @@ Partial Public Class ZaiFintechBankFileMappingAccountData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsAccountIDNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiFintechBankFileMappingAccount.AccountIDColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetAccountIDNull()
-            Me(Me.tableM_ZaiFintechBankFileMappingAccount.AccountIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsAccountNameNull() As Boolean
             Return Me.IsNull(Me.tableM_ZaiFintechBankFileMappingAccount.AccountNameColumn.ColumnName)
         End Function
@@ -991,18 +950,6 @@ Partial Public Class ZaiFintechBankFileMappingAccountData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetAccountNameNull()
             Me(Me.tableM_ZaiFintechBankFileMappingAccount.AccountNameColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDataTypeNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiFintechBankFileMappingAccount.DataTypeColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDataTypeNull()
-            Me(Me.tableM_ZaiFintechBankFileMappingAccount.DataTypeColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

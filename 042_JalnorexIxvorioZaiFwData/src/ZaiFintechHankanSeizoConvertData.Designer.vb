@@ -287,6 +287,8 @@ Partial Public Class ZaiFintechHankanSeizoConvertData
         
         Private columnYosoKbnSeizoKensetsu As Global.System.Data.DataColumn
         
+        Private columnYosoKbnHankan As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -379,6 +381,14 @@ Partial Public Class ZaiFintechHankanSeizoConvertData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property YosoKbnHankanColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnYosoKbnHankan
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -415,12 +425,18 @@ Partial Public Class ZaiFintechHankanSeizoConvertData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiFintechHankanSeizoConvertRow(ByVal JimushoID As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date, ByVal YosoKbnSeizoHojin As String, ByVal YosoKbnSeizoKojin As String, ByVal YosoKbnSeizoKensetsu As Decimal) As M_ZaiFintechHankanSeizoConvertRow
+        Public Overloads Function AddM_ZaiFintechHankanSeizoConvertRow(ByVal JimushoID As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date, ByVal YosoKbnSeizoHojin As String, ByVal YosoKbnSeizoKojin As String, ByVal YosoKbnSeizoKensetsu As Decimal, ByVal YosoKbnHankan As String) As M_ZaiFintechHankanSeizoConvertRow
             Dim rowM_ZaiFintechHankanSeizoConvertRow As M_ZaiFintechHankanSeizoConvertRow = CType(Me.NewRow,M_ZaiFintechHankanSeizoConvertRow)
-            Dim columnValuesArray() As Object = New Object() {JimushoID, RowVersion, LastUpdateUserID, LastUpdateTime, YosoKbnSeizoHojin, YosoKbnSeizoKojin, YosoKbnSeizoKensetsu}
+            Dim columnValuesArray() As Object = New Object() {JimushoID, RowVersion, LastUpdateUserID, LastUpdateTime, YosoKbnSeizoHojin, YosoKbnSeizoKojin, YosoKbnSeizoKensetsu, YosoKbnHankan}
             rowM_ZaiFintechHankanSeizoConvertRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowM_ZaiFintechHankanSeizoConvertRow)
             Return rowM_ZaiFintechHankanSeizoConvertRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByJimushoIDYosoKbnHankan(ByVal JimushoID As String, ByVal YosoKbnHankan As String) As M_ZaiFintechHankanSeizoConvertRow
+            Return CType(Me.Rows.Find(New Object() {JimushoID, YosoKbnHankan}),M_ZaiFintechHankanSeizoConvertRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -447,6 +463,7 @@ Partial Public Class ZaiFintechHankanSeizoConvertData
             Me.columnYosoKbnSeizoHojin = MyBase.Columns("YosoKbnSeizoHojin")
             Me.columnYosoKbnSeizoKojin = MyBase.Columns("YosoKbnSeizoKojin")
             Me.columnYosoKbnSeizoKensetsu = MyBase.Columns("YosoKbnSeizoKensetsu")
+            Me.columnYosoKbnHankan = MyBase.Columns("YosoKbnHankan")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -466,6 +483,11 @@ Partial Public Class ZaiFintechHankanSeizoConvertData
             MyBase.Columns.Add(Me.columnYosoKbnSeizoKojin)
             Me.columnYosoKbnSeizoKensetsu = New Global.System.Data.DataColumn("YosoKbnSeizoKensetsu", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnYosoKbnSeizoKensetsu)
+            Me.columnYosoKbnHankan = New Global.System.Data.DataColumn("YosoKbnHankan", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnYosoKbnHankan)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnJimushoID, Me.columnYosoKbnHankan}, true))
+            Me.columnJimushoID.AllowDBNull = false
+            Me.columnYosoKbnHankan.AllowDBNull = false
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -619,11 +641,7 @@ Partial Public Class ZaiFintechHankanSeizoConvertData
         
         Public Property JimushoID() As String
             Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiFintechHankanSeizoConvert.JimushoIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiFintechHankanSeizoConvert' にある列 'JimushoID' の値は DBNull です。", e)
-                End Try
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiFintechHankanSeizoConvert.JimushoIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_ZaiFintechHankanSeizoConvert.JimushoIDColumn.ColumnName) = value
@@ -776,15 +794,23 @@ Partial Public Class ZaiFintechHankanSeizoConvertData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsJimushoIDNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiFintechHankanSeizoConvert.JimushoIDColumn.ColumnName)
-        End Function
+        Public Property NYosoKbnHankan() As Object
+            Get
+                Return Me(Me.tableM_ZaiFintechHankanSeizoConvert.YosoKbnHankanColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiFintechHankanSeizoConvert.YosoKbnHankanColumn.ColumnName) = value
+            End Set
+        End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetJimushoIDNull()
-            Me(Me.tableM_ZaiFintechHankanSeizoConvert.JimushoIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
+        Public Property YosoKbnHankan() As String
+            Get
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiFintechHankanSeizoConvert.YosoKbnHankanColumn.ColumnName))
+            End Get
+            Set
+                Me(Me.tableM_ZaiFintechHankanSeizoConvert.YosoKbnHankanColumn.ColumnName) = value
+            End Set
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

@@ -285,6 +285,10 @@ Partial Public Class ZaiFintechYosoConvertBankData
         
         Private columnGenreID As Global.System.Data.DataColumn
         
+        Private columnYosoKbn As Global.System.Data.DataColumn
+        
+        Private columnIgyoYosoKbn As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -369,6 +373,22 @@ Partial Public Class ZaiFintechYosoConvertBankData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property YosoKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnYosoKbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property IgyoYosoKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIgyoYosoKbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -405,12 +425,18 @@ Partial Public Class ZaiFintechYosoConvertBankData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiFintechYosoConvertBankRow(ByVal JimushoID As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date, ByVal CategoryID As String, ByVal GenreID As String) As M_ZaiFintechYosoConvertBankRow
+        Public Overloads Function AddM_ZaiFintechYosoConvertBankRow(ByVal JimushoID As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date, ByVal CategoryID As String, ByVal GenreID As String, ByVal YosoKbn As String, ByVal IgyoYosoKbn As String) As M_ZaiFintechYosoConvertBankRow
             Dim rowM_ZaiFintechYosoConvertBankRow As M_ZaiFintechYosoConvertBankRow = CType(Me.NewRow,M_ZaiFintechYosoConvertBankRow)
-            Dim columnValuesArray() As Object = New Object() {JimushoID, RowVersion, LastUpdateUserID, LastUpdateTime, CategoryID, GenreID}
+            Dim columnValuesArray() As Object = New Object() {JimushoID, RowVersion, LastUpdateUserID, LastUpdateTime, CategoryID, GenreID, YosoKbn, IgyoYosoKbn}
             rowM_ZaiFintechYosoConvertBankRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowM_ZaiFintechYosoConvertBankRow)
             Return rowM_ZaiFintechYosoConvertBankRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByJimushoIDCategoryIDGenreID(ByVal JimushoID As String, ByVal CategoryID As String, ByVal GenreID As String) As M_ZaiFintechYosoConvertBankRow
+            Return CType(Me.Rows.Find(New Object() {JimushoID, CategoryID, GenreID}),M_ZaiFintechYosoConvertBankRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -436,6 +462,8 @@ Partial Public Class ZaiFintechYosoConvertBankData
             Me.columnLastUpdateTime = MyBase.Columns("LastUpdateTime")
             Me.columnCategoryID = MyBase.Columns("CategoryID")
             Me.columnGenreID = MyBase.Columns("GenreID")
+            Me.columnYosoKbn = MyBase.Columns("YosoKbn")
+            Me.columnIgyoYosoKbn = MyBase.Columns("IgyoYosoKbn")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -453,6 +481,14 @@ Partial Public Class ZaiFintechYosoConvertBankData
             MyBase.Columns.Add(Me.columnCategoryID)
             Me.columnGenreID = New Global.System.Data.DataColumn("GenreID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGenreID)
+            Me.columnYosoKbn = New Global.System.Data.DataColumn("YosoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnYosoKbn)
+            Me.columnIgyoYosoKbn = New Global.System.Data.DataColumn("IgyoYosoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIgyoYosoKbn)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnJimushoID, Me.columnCategoryID, Me.columnGenreID}, true))
+            Me.columnJimushoID.AllowDBNull = false
+            Me.columnCategoryID.AllowDBNull = false
+            Me.columnGenreID.AllowDBNull = false
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -606,11 +642,7 @@ Partial Public Class ZaiFintechYosoConvertBankData
         
         Public Property JimushoID() As String
             Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiFintechYosoConvertBank.JimushoIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiFintechYosoConvertBank' にある列 'JimushoID' の値は DBNull です。", e)
-                End Try
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiFintechYosoConvertBank.JimushoIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_ZaiFintechYosoConvertBank.JimushoIDColumn.ColumnName) = value
@@ -702,11 +734,7 @@ Partial Public Class ZaiFintechYosoConvertBankData
         
         Public Property CategoryID() As String
             Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiFintechYosoConvertBank.CategoryIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiFintechYosoConvertBank' にある列 'CategoryID' の値は DBNull です。", e)
-                End Try
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiFintechYosoConvertBank.CategoryIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_ZaiFintechYosoConvertBank.CategoryIDColumn.ColumnName) = value
@@ -726,11 +754,7 @@ Partial Public Class ZaiFintechYosoConvertBankData
         
         Public Property GenreID() As String
             Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiFintechYosoConvertBank.GenreIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiFintechYosoConvertBank' にある列 'GenreID' の値は DBNull です。", e)
-                End Try
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiFintechYosoConvertBank.GenreIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_ZaiFintechYosoConvertBank.GenreIDColumn.ColumnName) = value
@@ -739,15 +763,51 @@ Partial Public Class ZaiFintechYosoConvertBankData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsJimushoIDNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiFintechYosoConvertBank.JimushoIDColumn.ColumnName)
-        End Function
+        Public Property NYosoKbn() As Object
+            Get
+                Return Me(Me.tableM_ZaiFintechYosoConvertBank.YosoKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiFintechYosoConvertBank.YosoKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property YosoKbn() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiFintechYosoConvertBank.YosoKbnColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiFintechYosoConvertBank' にある列 'YosoKbn' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiFintechYosoConvertBank.YosoKbnColumn.ColumnName) = value
+            End Set
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetJimushoIDNull()
-            Me(Me.tableM_ZaiFintechYosoConvertBank.JimushoIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
+        Public Property NIgyoYosoKbn() As Object
+            Get
+                Return Me(Me.tableM_ZaiFintechYosoConvertBank.IgyoYosoKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiFintechYosoConvertBank.IgyoYosoKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property IgyoYosoKbn() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiFintechYosoConvertBank.IgyoYosoKbnColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiFintechYosoConvertBank' にある列 'IgyoYosoKbn' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiFintechYosoConvertBank.IgyoYosoKbnColumn.ColumnName) = value
+            End Set
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -787,26 +847,26 @@ Partial Public Class ZaiFintechYosoConvertBankData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsCategoryIDNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiFintechYosoConvertBank.CategoryIDColumn.ColumnName)
+        Public Function IsYosoKbnNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiFintechYosoConvertBank.YosoKbnColumn.ColumnName)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetCategoryIDNull()
-            Me(Me.tableM_ZaiFintechYosoConvertBank.CategoryIDColumn.ColumnName) = Global.System.Convert.DBNull
+        Public Sub SetYosoKbnNull()
+            Me(Me.tableM_ZaiFintechYosoConvertBank.YosoKbnColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsGenreIDNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiFintechYosoConvertBank.GenreIDColumn.ColumnName)
+        Public Function IsIgyoYosoKbnNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiFintechYosoConvertBank.IgyoYosoKbnColumn.ColumnName)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetGenreIDNull()
-            Me(Me.tableM_ZaiFintechYosoConvertBank.GenreIDColumn.ColumnName) = Global.System.Convert.DBNull
+        Public Sub SetIgyoYosoKbnNull()
+            Me(Me.tableM_ZaiFintechYosoConvertBank.IgyoYosoKbnColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

@@ -645,7 +645,7 @@ Partial Public Class ZaiFukaInfoShiyoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiFukaInfoShiyoRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal KamokuCode As Integer, ByVal KamokuNaibuID As Integer, ByVal HojoNaibuID As Integer, ByVal SpaceHojoShiyoKbn As Boolean, ByVal YosoKbn As String, ByVal KamokuCodeChar As String, ByVal KamokuHyojiName As String, ByVal KishuZandaka As Decimal, ByVal Zandaka1 As Decimal, ByVal Zandaka2 As Decimal, ByVal Zandaka3 As Decimal, ByVal Zandaka4 As Decimal, ByVal Zandaka5 As Decimal, ByVal Zandaka6 As Decimal, ByVal Zandaka7 As Decimal, ByVal Zandaka8 As Decimal, ByVal Zandaka9 As Decimal, ByVal Zandaka10 As Decimal, ByVal Zandaka11 As Decimal, ByVal Zandaka12 As Decimal, ByVal Zandaka13 As Decimal, ByVal TotalSeifuKbn As String, ByVal ChohyoID As String, ByVal MakeKbn As String, ByVal ChohyoKbn As Integer, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiFukaInfoShiyoRow
+        Public Overloads Function AddM_ZaiFukaInfoShiyoRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal KamokuCode As Integer, ByVal KamokuNaibuID As Integer, ByVal HojoNaibuID As Integer, ByVal SpaceHojoShiyoKbn As Boolean, ByVal YosoKbn As String, ByVal KamokuCodeChar As String, ByVal KamokuHyojiName As String, ByVal KishuZandaka As Decimal, ByVal Zandaka1 As Decimal, ByVal Zandaka2 As Decimal, ByVal Zandaka3 As Decimal, ByVal Zandaka4 As Decimal, ByVal Zandaka5 As Decimal, ByVal Zandaka6 As Decimal, ByVal Zandaka7 As Decimal, ByVal Zandaka8 As Decimal, ByVal Zandaka9 As Decimal, ByVal Zandaka10 As Decimal, ByVal Zandaka11 As Decimal, ByVal Zandaka12 As Decimal, ByVal Zandaka13 As Decimal, ByVal TotalSeifuKbn As String, ByVal ChohyoID As Integer, ByVal MakeKbn As Boolean, ByVal ChohyoKbn As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiFukaInfoShiyoRow
             Dim rowM_ZaiFukaInfoShiyoRow As M_ZaiFukaInfoShiyoRow = CType(Me.NewRow,M_ZaiFukaInfoShiyoRow)
             Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, KamokuCode, KamokuNaibuID, HojoNaibuID, SpaceHojoShiyoKbn, YosoKbn, KamokuCodeChar, KamokuHyojiName, KishuZandaka, Zandaka1, Zandaka2, Zandaka3, Zandaka4, Zandaka5, Zandaka6, Zandaka7, Zandaka8, Zandaka9, Zandaka10, Zandaka11, Zandaka12, Zandaka13, TotalSeifuKbn, ChohyoID, MakeKbn, ChohyoKbn, RowVersion, LastUpdateUserID, LastUpdateTime}
             rowM_ZaiFukaInfoShiyoRow.ItemArray = columnValuesArray
@@ -655,7 +655,7 @@ Partial Public Class ZaiFukaInfoShiyoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByJimushoIDNaibuIDChohyoKbnChohyoID(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal ChohyoKbn As Integer, ByVal ChohyoID As String) As M_ZaiFukaInfoShiyoRow
+        Public Function FindByJimushoIDNaibuIDChohyoKbnChohyoID(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal ChohyoKbn As String, ByVal ChohyoID As Integer) As M_ZaiFukaInfoShiyoRow
             Return CType(Me.Rows.Find(New Object() {JimushoID, NaibuID, ChohyoKbn, ChohyoID}),M_ZaiFukaInfoShiyoRow)
         End Function
         
@@ -759,11 +759,11 @@ Partial Public Class ZaiFukaInfoShiyoData
             MyBase.Columns.Add(Me.columnZandaka13)
             Me.columnTotalSeifuKbn = New Global.System.Data.DataColumn("TotalSeifuKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotalSeifuKbn)
-            Me.columnChohyoID = New Global.System.Data.DataColumn("ChohyoID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnChohyoID = New Global.System.Data.DataColumn("ChohyoID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnChohyoID)
-            Me.columnMakeKbn = New Global.System.Data.DataColumn("MakeKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnMakeKbn = New Global.System.Data.DataColumn("MakeKbn", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMakeKbn)
-            Me.columnChohyoKbn = New Global.System.Data.DataColumn("ChohyoKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnChohyoKbn = New Global.System.Data.DataColumn("ChohyoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnChohyoKbn)
             Me.columnRowVersion = New Global.System.Data.DataColumn("RowVersion", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRowVersion)
@@ -1495,9 +1495,9 @@ Partial Public Class ZaiFukaInfoShiyoData
             End Set
         End Property
         
-        Public Property ChohyoID() As String
+        Public Property ChohyoID() As Integer
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiFukaInfoShiyo.ChohyoIDColumn.ColumnName))
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiFukaInfoShiyo.ChohyoIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_ZaiFukaInfoShiyo.ChohyoIDColumn.ColumnName) = value
@@ -1515,10 +1515,10 @@ Partial Public Class ZaiFukaInfoShiyoData
             End Set
         End Property
         
-        Public Property MakeKbn() As String
+        Public Property MakeKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiFukaInfoShiyo.MakeKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_ZaiFukaInfoShiyo.MakeKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiFukaInfoShiyo' にある列 'MakeKbn' の値は DBNull です。", e)
                 End Try
@@ -1539,9 +1539,9 @@ Partial Public Class ZaiFukaInfoShiyoData
             End Set
         End Property
         
-        Public Property ChohyoKbn() As Integer
+        Public Property ChohyoKbn() As String
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiFukaInfoShiyo.ChohyoKbnColumn.ColumnName))
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiFukaInfoShiyo.ChohyoKbnColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_ZaiFukaInfoShiyo.ChohyoKbnColumn.ColumnName) = value

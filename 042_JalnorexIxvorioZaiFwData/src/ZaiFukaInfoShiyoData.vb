@@ -6,7 +6,7 @@ Partial Public Class ZaiFukaInfoShiyoData
         ''' The primary key is JimushoID, NaibuID, ChohyoKbn, ChohyoID; this keeps the earlier
         ''' name with the keys in the order JimushoID, NaibuID, ChohyoID, ChohyoKbn.
         ''' </summary>
-        Public Function FindByJimushoIDNaibuIDChohyoIDChohyoKbn(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal ChohyoID As String, ByVal ChohyoKbn As Integer) As M_ZaiFukaInfoShiyoRow
+        Public Function FindByJimushoIDNaibuIDChohyoIDChohyoKbn(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal ChohyoID As Integer, ByVal ChohyoKbn As String) As M_ZaiFukaInfoShiyoRow
             Return Me.FindByJimushoIDNaibuIDChohyoKbnChohyoID(JimushoID, NaibuID, ChohyoKbn, ChohyoID)
         End Function
 

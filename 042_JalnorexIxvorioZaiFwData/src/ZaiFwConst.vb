@@ -348,6 +348,9 @@ Public Class ZaiFwConst
         Stacker = 13
         ShiwakeStaker = 13
         ImplantGuideWindow_3_1 = 13
+        ' The guides the journal entry screen opens from the amount box and the account box.
+        frmSiirezei = 4
+        frmKamoku = 0
     End Enum
 
     ''' <summary>
@@ -744,6 +747,9 @@ Public Class ZaiFwConst
         Yosanhi_Rengetsu = 4
         KcYosanJissekiHikaku = 5
         Yosan_Jisseki_Hikaku = 5
+        ' The two-period trial balance checks of the journal screens' menu.
+        KiHikakuDogetsu = 1
+        KiHikakuKimatsu = 2
     End Enum
 
     ''' <summary>
@@ -831,6 +837,10 @@ Public Class ZaiFwConst
         Category1 = 1
         Category2 = 2
         Category3 = 3
+        ' The consumption tax reports (053), as the other Sh reports use Zei.
+        Sh = 2
+        zai_sh = 2
+        GeneralAccounting = 2
     End Enum
 
     ''' <summary>
@@ -919,6 +929,10 @@ Public Class ZaiFwConst
         LightPink = 9
         CreamGreen = 9
         LightPurple = 9
+        ' The colour of a sticky note whose colour is not stored (the journal screens' default).
+        BLACK = 9
+        ' The ledger search's colour filter before one is picked: no colour filter.
+        DefaultNone = 9
     End Enum
 
     ''' <summary>
@@ -1117,6 +1131,14 @@ Public Class ZaiFwConst
         ZenkinoNarabi = 2
         KiKbn_Zenki = 2
         Zennen = 2
+        ' The current year under the names of the Sh/Bm output screens and the journal base (当期 = 1, 翌期 = 0).
+        Hanki = 1
+        Nennji = 0
+        Gessji = 1
+        Kihon = 1
+        ' The month selector of the balance input follows the year chosen in its combo (1 当期, else 翌期).
+        HaraidashiJigyouKi = 1
+        HaraidashiHoukatsuShiyou = 0
     End Enum
 
     ''' <summary>
@@ -1274,6 +1296,9 @@ Public Class ZaiFwConst
         ShoriTsukiKbnGestuji = 0
         ShoriTsukiKbnKessan = 1
         ShoriTsukiKbnNenji = 2
+        Getsuji = 0
+        GetsujiKessan = 1
+        Nenji = 2
     End Enum
 
     ''' <summary>
@@ -1301,6 +1326,50 @@ Public Class ZaiFwConst
     ''' mark is set (SetSeikyuKbnBackColor marks an error for any other text).
     ''' </summary>
     Public Const SeikyuKbn As String = ""
+
+    ''' <summary>
+    ''' The claim kinds of the invoice special cases the transfer slip looks for (SeikyuKbn codes):
+    ''' 特例税額, 特例税額(込み), 外貨税特例. None of them is in the seeded claim kinds, so the slip
+    ''' leaves its claim boxes as they are.
+    ''' </summary>
+    Public Const SkTokuReZei As String = "4"
+    Public Const SkTokuReKom As String = "5"
+    Public Const SkGaikazeiTokuRe As String = "6"
+
+    ''' <summary>
+    ''' The background colours (ARGB) of a claim-kind box by its control kind 1, 2 and 3: the colours the
+    ''' other journal screens give the same kinds (Invoice.ColorPattern Tokurei, Keikasochi, KeikasochiKimatsu).
+    ''' </summary>
+    Public Const BackColorYellow As Integer = &HFFFFFF00
+    Public Const BackColorRed As Integer = &HFFFF8C00
+    Public Const BackColorPink As Integer = &HFF9ACD32
+
+    ''' <summary>
+    ''' The row kind (GyoKbn) of the consumption tax error list: 1 the journal rows in error, the rows
+    ''' whose slips the error list dialog shows (028 ZaiShKeisanOutputCreateLogic takes GyoKbn = 1 too).
+    ''' </summary>
+    Public Enum ChgGyoKbn As Integer
+        SiireLoadBill = 1
+    End Enum
+
+    ''' <summary>
+    ''' The cash-book codes of the receipt import's name matching (068 frmZaiFtReceiptDataImport):
+    ''' the YosoKbn of the account a receipt is paid from (Debit, a deposit: 31112…) and of the card
+    ''' payable it is charged to (Credit: 4…). The full codes are not in the callers: the plainest
+    ''' 14-digit codes of those two groups, in the form of the cash code 31111120000000.
+    ''' </summary>
+    Public NotInheritable Class Suitocho
+        Private Sub New()
+        End Sub
+
+        Public NotInheritable Class YosoKbn
+            Private Sub New()
+            End Sub
+
+            Public Const Debit As String = "31112000000000"
+            Public Const Credit As String = "40000000000000"
+        End Class
+    End Class
 
     ''' <summary>Active of the fintech categories and accounts (Integer): 1 in use.</summary>
     Public Enum Active As Integer

@@ -285,8 +285,6 @@ Partial Public Class ZaiGokeiKamokuData
         
         Private columnYosoKbn As Global.System.Data.DataColumn
         
-        Private columnKamokuCodeChar As Global.System.Data.DataColumn
-        
         Private columnHojoCode As Global.System.Data.DataColumn
         
         Private columnGokeiCode As Global.System.Data.DataColumn
@@ -308,6 +306,10 @@ Partial Public Class ZaiGokeiKamokuData
         Private columnLastUpdateUserID As Global.System.Data.DataColumn
         
         Private columnLastUpdateTime As Global.System.Data.DataColumn
+        
+        Private columnGokeiName As Global.System.Data.DataColumn
+        
+        Private columnShukeisakiNaibuID As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -389,14 +391,6 @@ Partial Public Class ZaiGokeiKamokuData
         Public ReadOnly Property YosoKbnColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnYosoKbn
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property KamokuCodeCharColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnKamokuCodeChar
             End Get
         End Property
         
@@ -489,6 +483,22 @@ Partial Public Class ZaiGokeiKamokuData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property GokeiNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGokeiName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ShukeisakiNaibuIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShukeisakiNaibuID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -525,9 +535,9 @@ Partial Public Class ZaiGokeiKamokuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiGokeiKamokuRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal GokeiNaibuID As Integer, ByVal GokeiCodeChar As String, ByVal HyojiName As String, ByVal YosoKbn As String, ByVal KamokuCodeChar As String, ByVal HojoCode As String, ByVal GokeiCode As Integer, ByVal KariKashiKbn As String, ByVal BSPLKbn As String, ByVal YosoShikibetsuID As String, ByVal KamokuTaikeiNaibuID As Integer, ByVal BumonNaibuID As Integer, ByVal ShiyoKbn As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiGokeiKamokuRow
+        Public Overloads Function AddM_ZaiGokeiKamokuRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal GokeiNaibuID As Integer, ByVal GokeiCodeChar As String, ByVal HyojiName As String, ByVal YosoKbn As String, ByVal HojoCode As String, ByVal GokeiCode As Integer, ByVal KariKashiKbn As String, ByVal BSPLKbn As String, ByVal YosoShikibetsuID As String, ByVal KamokuTaikeiNaibuID As Integer, ByVal BumonNaibuID As Integer, ByVal ShiyoKbn As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date, ByVal GokeiName As String, ByVal ShukeisakiNaibuID As Integer) As M_ZaiGokeiKamokuRow
             Dim rowM_ZaiGokeiKamokuRow As M_ZaiGokeiKamokuRow = CType(Me.NewRow,M_ZaiGokeiKamokuRow)
-            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, GokeiNaibuID, GokeiCodeChar, HyojiName, YosoKbn, KamokuCodeChar, HojoCode, GokeiCode, KariKashiKbn, BSPLKbn, YosoShikibetsuID, KamokuTaikeiNaibuID, BumonNaibuID, ShiyoKbn, RowVersion, LastUpdateUserID, LastUpdateTime}
+            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, GokeiNaibuID, GokeiCodeChar, HyojiName, YosoKbn, HojoCode, GokeiCode, KariKashiKbn, BSPLKbn, YosoShikibetsuID, KamokuTaikeiNaibuID, BumonNaibuID, ShiyoKbn, RowVersion, LastUpdateUserID, LastUpdateTime, GokeiName, ShukeisakiNaibuID}
             rowM_ZaiGokeiKamokuRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowM_ZaiGokeiKamokuRow)
             Return rowM_ZaiGokeiKamokuRow
@@ -556,7 +566,6 @@ Partial Public Class ZaiGokeiKamokuData
             Me.columnGokeiCodeChar = MyBase.Columns("GokeiCodeChar")
             Me.columnHyojiName = MyBase.Columns("HyojiName")
             Me.columnYosoKbn = MyBase.Columns("YosoKbn")
-            Me.columnKamokuCodeChar = MyBase.Columns("KamokuCodeChar")
             Me.columnHojoCode = MyBase.Columns("HojoCode")
             Me.columnGokeiCode = MyBase.Columns("GokeiCode")
             Me.columnKariKashiKbn = MyBase.Columns("KariKashiKbn")
@@ -568,6 +577,8 @@ Partial Public Class ZaiGokeiKamokuData
             Me.columnRowVersion = MyBase.Columns("RowVersion")
             Me.columnLastUpdateUserID = MyBase.Columns("LastUpdateUserID")
             Me.columnLastUpdateTime = MyBase.Columns("LastUpdateTime")
+            Me.columnGokeiName = MyBase.Columns("GokeiName")
+            Me.columnShukeisakiNaibuID = MyBase.Columns("ShukeisakiNaibuID")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -585,8 +596,6 @@ Partial Public Class ZaiGokeiKamokuData
             MyBase.Columns.Add(Me.columnHyojiName)
             Me.columnYosoKbn = New Global.System.Data.DataColumn("YosoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnYosoKbn)
-            Me.columnKamokuCodeChar = New Global.System.Data.DataColumn("KamokuCodeChar", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKamokuCodeChar)
             Me.columnHojoCode = New Global.System.Data.DataColumn("HojoCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHojoCode)
             Me.columnGokeiCode = New Global.System.Data.DataColumn("GokeiCode", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
@@ -609,6 +618,10 @@ Partial Public Class ZaiGokeiKamokuData
             MyBase.Columns.Add(Me.columnLastUpdateUserID)
             Me.columnLastUpdateTime = New Global.System.Data.DataColumn("LastUpdateTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLastUpdateTime)
+            Me.columnGokeiName = New Global.System.Data.DataColumn("GokeiName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGokeiName)
+            Me.columnShukeisakiNaibuID = New Global.System.Data.DataColumn("ShukeisakiNaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShukeisakiNaibuID)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -895,30 +908,6 @@ Partial Public Class ZaiGokeiKamokuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NKamokuCodeChar() As Object
-            Get
-                Return Me(Me.tableM_ZaiGokeiKamoku.KamokuCodeCharColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableM_ZaiGokeiKamoku.KamokuCodeCharColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property KamokuCodeChar() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiGokeiKamoku.KamokuCodeCharColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiGokeiKamoku' にある列 'KamokuCodeChar' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableM_ZaiGokeiKamoku.KamokuCodeCharColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NHojoCode() As Object
             Get
                 Return Me(Me.tableM_ZaiGokeiKamoku.HojoCodeColumn.ColumnName)
@@ -1183,6 +1172,54 @@ Partial Public Class ZaiGokeiKamokuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NGokeiName() As Object
+            Get
+                Return Me(Me.tableM_ZaiGokeiKamoku.GokeiNameColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiGokeiKamoku.GokeiNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property GokeiName() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiGokeiKamoku.GokeiNameColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiGokeiKamoku' にある列 'GokeiName' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiGokeiKamoku.GokeiNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NShukeisakiNaibuID() As Object
+            Get
+                Return Me(Me.tableM_ZaiGokeiKamoku.ShukeisakiNaibuIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiGokeiKamoku.ShukeisakiNaibuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property ShukeisakiNaibuID() As Integer
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiGokeiKamoku.ShukeisakiNaibuIDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiGokeiKamoku' にある列 'ShukeisakiNaibuID' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiGokeiKamoku.ShukeisakiNaibuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsJimushoIDNull() As Boolean
             Return Me.IsNull(Me.tableM_ZaiGokeiKamoku.JimushoIDColumn.ColumnName)
         End Function
@@ -1251,18 +1288,6 @@ Partial Public Class ZaiGokeiKamokuData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetYosoKbnNull()
             Me(Me.tableM_ZaiGokeiKamoku.YosoKbnColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsKamokuCodeCharNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiGokeiKamoku.KamokuCodeCharColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetKamokuCodeCharNull()
-            Me(Me.tableM_ZaiGokeiKamoku.KamokuCodeCharColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1395,6 +1420,30 @@ Partial Public Class ZaiGokeiKamokuData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetLastUpdateTimeNull()
             Me(Me.tableM_ZaiGokeiKamoku.LastUpdateTimeColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsGokeiNameNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiGokeiKamoku.GokeiNameColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetGokeiNameNull()
+            Me(Me.tableM_ZaiGokeiKamoku.GokeiNameColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsShukeisakiNaibuIDNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiGokeiKamoku.ShukeisakiNaibuIDColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetShukeisakiNaibuIDNull()
+            Me(Me.tableM_ZaiGokeiKamoku.ShukeisakiNaibuIDColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

@@ -287,6 +287,8 @@ Partial Public Class ZaiGokeiKamokuGenponData
         
         Private columnLastUpdateTime As Global.System.Data.DataColumn
         
+        Private columnGokeiName As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -379,6 +381,14 @@ Partial Public Class ZaiGokeiKamokuGenponData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property GokeiNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGokeiName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -415,9 +425,9 @@ Partial Public Class ZaiGokeiKamokuGenponData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiGokeiKamokuGenponRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal KamokuTaikeiNaibuID As Integer, ByVal GokeiNaibuID As Integer, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiGokeiKamokuGenponRow
+        Public Overloads Function AddM_ZaiGokeiKamokuGenponRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal KamokuTaikeiNaibuID As Integer, ByVal GokeiNaibuID As Integer, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date, ByVal GokeiName As String) As M_ZaiGokeiKamokuGenponRow
             Dim rowM_ZaiGokeiKamokuGenponRow As M_ZaiGokeiKamokuGenponRow = CType(Me.NewRow,M_ZaiGokeiKamokuGenponRow)
-            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, KamokuTaikeiNaibuID, GokeiNaibuID, RowVersion, LastUpdateUserID, LastUpdateTime}
+            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, KamokuTaikeiNaibuID, GokeiNaibuID, RowVersion, LastUpdateUserID, LastUpdateTime, GokeiName}
             rowM_ZaiGokeiKamokuGenponRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowM_ZaiGokeiKamokuGenponRow)
             Return rowM_ZaiGokeiKamokuGenponRow
@@ -447,6 +457,7 @@ Partial Public Class ZaiGokeiKamokuGenponData
             Me.columnRowVersion = MyBase.Columns("RowVersion")
             Me.columnLastUpdateUserID = MyBase.Columns("LastUpdateUserID")
             Me.columnLastUpdateTime = MyBase.Columns("LastUpdateTime")
+            Me.columnGokeiName = MyBase.Columns("GokeiName")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -466,6 +477,8 @@ Partial Public Class ZaiGokeiKamokuGenponData
             MyBase.Columns.Add(Me.columnLastUpdateUserID)
             Me.columnLastUpdateTime = New Global.System.Data.DataColumn("LastUpdateTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLastUpdateTime)
+            Me.columnGokeiName = New Global.System.Data.DataColumn("GokeiName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGokeiName)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -776,6 +789,30 @@ Partial Public Class ZaiGokeiKamokuGenponData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NGokeiName() As Object
+            Get
+                Return Me(Me.tableM_ZaiGokeiKamokuGenpon.GokeiNameColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiGokeiKamokuGenpon.GokeiNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property GokeiName() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiGokeiKamokuGenpon.GokeiNameColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiGokeiKamokuGenpon' にある列 'GokeiName' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiGokeiKamokuGenpon.GokeiNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsJimushoIDNull() As Boolean
             Return Me.IsNull(Me.tableM_ZaiGokeiKamokuGenpon.JimushoIDColumn.ColumnName)
         End Function
@@ -856,6 +893,18 @@ Partial Public Class ZaiGokeiKamokuGenponData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetLastUpdateTimeNull()
             Me(Me.tableM_ZaiGokeiKamokuGenpon.LastUpdateTimeColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsGokeiNameNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiGokeiKamokuGenpon.GokeiNameColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetGokeiNameNull()
+            Me(Me.tableM_ZaiGokeiKamokuGenpon.GokeiNameColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

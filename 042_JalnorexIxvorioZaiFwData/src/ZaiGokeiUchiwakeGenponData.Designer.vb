@@ -289,6 +289,8 @@ Partial Public Class ZaiGokeiUchiwakeGenponData
         
         Private columnLastUpdateTime As Global.System.Data.DataColumn
         
+        Private columnUchiwakeHyodai As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -389,6 +391,14 @@ Partial Public Class ZaiGokeiUchiwakeGenponData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property UchiwakeHyodaiColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUchiwakeHyodai
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -425,9 +435,9 @@ Partial Public Class ZaiGokeiUchiwakeGenponData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiGokeiUchiwakeGenponRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal KamokuTaikeiNaibuID As Integer, ByVal ChohyoNumber As Integer, ByVal UchiwakeNumber As Integer, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiGokeiUchiwakeGenponRow
+        Public Overloads Function AddM_ZaiGokeiUchiwakeGenponRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal KamokuTaikeiNaibuID As Integer, ByVal ChohyoNumber As Integer, ByVal UchiwakeNumber As Integer, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date, ByVal UchiwakeHyodai As String) As M_ZaiGokeiUchiwakeGenponRow
             Dim rowM_ZaiGokeiUchiwakeGenponRow As M_ZaiGokeiUchiwakeGenponRow = CType(Me.NewRow,M_ZaiGokeiUchiwakeGenponRow)
-            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, KamokuTaikeiNaibuID, ChohyoNumber, UchiwakeNumber, RowVersion, LastUpdateUserID, LastUpdateTime}
+            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, KamokuTaikeiNaibuID, ChohyoNumber, UchiwakeNumber, RowVersion, LastUpdateUserID, LastUpdateTime, UchiwakeHyodai}
             rowM_ZaiGokeiUchiwakeGenponRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowM_ZaiGokeiUchiwakeGenponRow)
             Return rowM_ZaiGokeiUchiwakeGenponRow
@@ -458,6 +468,7 @@ Partial Public Class ZaiGokeiUchiwakeGenponData
             Me.columnRowVersion = MyBase.Columns("RowVersion")
             Me.columnLastUpdateUserID = MyBase.Columns("LastUpdateUserID")
             Me.columnLastUpdateTime = MyBase.Columns("LastUpdateTime")
+            Me.columnUchiwakeHyodai = MyBase.Columns("UchiwakeHyodai")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -479,6 +490,8 @@ Partial Public Class ZaiGokeiUchiwakeGenponData
             MyBase.Columns.Add(Me.columnLastUpdateUserID)
             Me.columnLastUpdateTime = New Global.System.Data.DataColumn("LastUpdateTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLastUpdateTime)
+            Me.columnUchiwakeHyodai = New Global.System.Data.DataColumn("UchiwakeHyodai", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUchiwakeHyodai)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -813,6 +826,30 @@ Partial Public Class ZaiGokeiUchiwakeGenponData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NUchiwakeHyodai() As Object
+            Get
+                Return Me(Me.tableM_ZaiGokeiUchiwakeGenpon.UchiwakeHyodaiColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiGokeiUchiwakeGenpon.UchiwakeHyodaiColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property UchiwakeHyodai() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiGokeiUchiwakeGenpon.UchiwakeHyodaiColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiGokeiUchiwakeGenpon' にある列 'UchiwakeHyodai' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiGokeiUchiwakeGenpon.UchiwakeHyodaiColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsJimushoIDNull() As Boolean
             Return Me.IsNull(Me.tableM_ZaiGokeiUchiwakeGenpon.JimushoIDColumn.ColumnName)
         End Function
@@ -905,6 +942,18 @@ Partial Public Class ZaiGokeiUchiwakeGenponData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetLastUpdateTimeNull()
             Me(Me.tableM_ZaiGokeiUchiwakeGenpon.LastUpdateTimeColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsUchiwakeHyodaiNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiGokeiUchiwakeGenpon.UchiwakeHyodaiColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetUchiwakeHyodaiNull()
+            Me(Me.tableM_ZaiGokeiUchiwakeGenpon.UchiwakeHyodaiColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

@@ -349,6 +349,14 @@ Partial Public Class ZaiHojoKamokuData
         
         Private columnLastUpdateTime As Global.System.Data.DataColumn
         
+        Private columnHjNen As Global.System.Data.DataColumn
+        
+        Private columnKessanKbn As Global.System.Data.DataColumn
+        
+        Private columnKanjoKamokuCode As Global.System.Data.DataColumn
+        
+        Private columnHojoKamokuCode As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -689,6 +697,38 @@ Partial Public Class ZaiHojoKamokuData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HjNenColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHjNen
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KessanKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKessanKbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KanjoKamokuCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKanjoKamokuCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HojoKamokuCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHojoKamokuCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -725,9 +765,9 @@ Partial Public Class ZaiHojoKamokuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiHojoKamokuRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal KamokuNaibuID As Integer, ByVal HojoCode As String, ByVal HojoNaibuID As Integer, ByVal HyojiName As String, ByVal HojoName As String, ByVal Furigana As String, ByVal KazeiKbn As Integer, ByVal ZeirituKbn As String, ByVal ZeiritsuHenkoKbn As String, ByVal SeikyuKbn As String, ByVal TokureiName As String, ByVal InputKbn As String, ByVal DeleteKbn As Boolean, ByVal SerialNumber As Integer, ByVal KamokuCode As Integer, ByVal BumonShiyoKbn As Boolean, ByVal ProjectShiyoKbn As Boolean, ByVal KamokuCodeChar As String, ByVal GokeiCodeChar As String, ByVal YosoKbn As String, ByVal BumonCode As String, ByVal BumonName As String, ByVal ShiyoKbn As String, ByVal HojoShiyoKbn As Boolean, ByVal BumonNaibuID As Integer, ByVal EntryStyleKbn As String, ByVal JishoID As Integer, ByVal JishoCode As String, ByVal TorihikiTekiyoName As String, ByVal TorihikiTekiyoNameFurigana As String, ByVal ZeiritsuTekiyoKikanFrom As Date, ByVal ZeiritsuTekiyoKikanTo As Date, ByVal UseOutSide As Date, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiHojoKamokuRow
+        Public Overloads Function AddM_ZaiHojoKamokuRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal KamokuNaibuID As Integer, ByVal HojoCode As String, ByVal HojoNaibuID As Integer, ByVal HyojiName As String, ByVal HojoName As String, ByVal Furigana As String, ByVal KazeiKbn As Integer, ByVal ZeirituKbn As String, ByVal ZeiritsuHenkoKbn As String, ByVal SeikyuKbn As String, ByVal TokureiName As String, ByVal InputKbn As String, ByVal DeleteKbn As Boolean, ByVal SerialNumber As Integer, ByVal KamokuCode As Integer, ByVal BumonShiyoKbn As Boolean, ByVal ProjectShiyoKbn As Boolean, ByVal KamokuCodeChar As String, ByVal GokeiCodeChar As String, ByVal YosoKbn As String, ByVal BumonCode As String, ByVal BumonName As String, ByVal ShiyoKbn As String, ByVal HojoShiyoKbn As Boolean, ByVal BumonNaibuID As Integer, ByVal EntryStyleKbn As String, ByVal JishoID As Integer, ByVal JishoCode As String, ByVal TorihikiTekiyoName As String, ByVal TorihikiTekiyoNameFurigana As String, ByVal ZeiritsuTekiyoKikanFrom As Date, ByVal ZeiritsuTekiyoKikanTo As Date, ByVal UseOutSide As Date, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date, ByVal HjNen As Integer, ByVal KessanKbn As Integer, ByVal KanjoKamokuCode As String, ByVal HojoKamokuCode As String) As M_ZaiHojoKamokuRow
             Dim rowM_ZaiHojoKamokuRow As M_ZaiHojoKamokuRow = CType(Me.NewRow,M_ZaiHojoKamokuRow)
-            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, KamokuNaibuID, HojoCode, HojoNaibuID, HyojiName, HojoName, Furigana, KazeiKbn, ZeirituKbn, ZeiritsuHenkoKbn, SeikyuKbn, TokureiName, InputKbn, DeleteKbn, SerialNumber, KamokuCode, BumonShiyoKbn, ProjectShiyoKbn, KamokuCodeChar, GokeiCodeChar, YosoKbn, BumonCode, BumonName, ShiyoKbn, HojoShiyoKbn, BumonNaibuID, EntryStyleKbn, JishoID, JishoCode, TorihikiTekiyoName, TorihikiTekiyoNameFurigana, ZeiritsuTekiyoKikanFrom, ZeiritsuTekiyoKikanTo, UseOutSide, RowVersion, LastUpdateUserID, LastUpdateTime}
+            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, KamokuNaibuID, HojoCode, HojoNaibuID, HyojiName, HojoName, Furigana, KazeiKbn, ZeirituKbn, ZeiritsuHenkoKbn, SeikyuKbn, TokureiName, InputKbn, DeleteKbn, SerialNumber, KamokuCode, BumonShiyoKbn, ProjectShiyoKbn, KamokuCodeChar, GokeiCodeChar, YosoKbn, BumonCode, BumonName, ShiyoKbn, HojoShiyoKbn, BumonNaibuID, EntryStyleKbn, JishoID, JishoCode, TorihikiTekiyoName, TorihikiTekiyoNameFurigana, ZeiritsuTekiyoKikanFrom, ZeiritsuTekiyoKikanTo, UseOutSide, RowVersion, LastUpdateUserID, LastUpdateTime, HjNen, KessanKbn, KanjoKamokuCode, HojoKamokuCode}
             rowM_ZaiHojoKamokuRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowM_ZaiHojoKamokuRow)
             Return rowM_ZaiHojoKamokuRow
@@ -794,6 +834,10 @@ Partial Public Class ZaiHojoKamokuData
             Me.columnRowVersion = MyBase.Columns("RowVersion")
             Me.columnLastUpdateUserID = MyBase.Columns("LastUpdateUserID")
             Me.columnLastUpdateTime = MyBase.Columns("LastUpdateTime")
+            Me.columnHjNen = MyBase.Columns("HjNen")
+            Me.columnKessanKbn = MyBase.Columns("KessanKbn")
+            Me.columnKanjoKamokuCode = MyBase.Columns("KanjoKamokuCode")
+            Me.columnHojoKamokuCode = MyBase.Columns("HojoKamokuCode")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -875,6 +919,14 @@ Partial Public Class ZaiHojoKamokuData
             MyBase.Columns.Add(Me.columnLastUpdateUserID)
             Me.columnLastUpdateTime = New Global.System.Data.DataColumn("LastUpdateTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLastUpdateTime)
+            Me.columnHjNen = New Global.System.Data.DataColumn("HjNen", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHjNen)
+            Me.columnKessanKbn = New Global.System.Data.DataColumn("KessanKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKessanKbn)
+            Me.columnKanjoKamokuCode = New Global.System.Data.DataColumn("KanjoKamokuCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKanjoKamokuCode)
+            Me.columnHojoKamokuCode = New Global.System.Data.DataColumn("HojoKamokuCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHojoKamokuCode)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnJimushoID, Me.columnNaibuID, Me.columnKamokuNaibuID, Me.columnHojoNaibuID}, true))
             Me.columnJimushoID.AllowDBNull = false
             Me.columnNaibuID.AllowDBNull = false
@@ -1918,6 +1970,102 @@ Partial Public Class ZaiHojoKamokuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHjNen() As Object
+            Get
+                Return Me(Me.tableM_ZaiHojoKamoku.HjNenColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiHojoKamoku.HjNenColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HjNen() As Integer
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiHojoKamoku.HjNenColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiHojoKamoku' にある列 'HjNen' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiHojoKamoku.HjNenColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKessanKbn() As Object
+            Get
+                Return Me(Me.tableM_ZaiHojoKamoku.KessanKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiHojoKamoku.KessanKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KessanKbn() As Integer
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiHojoKamoku.KessanKbnColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiHojoKamoku' にある列 'KessanKbn' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiHojoKamoku.KessanKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKanjoKamokuCode() As Object
+            Get
+                Return Me(Me.tableM_ZaiHojoKamoku.KanjoKamokuCodeColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiHojoKamoku.KanjoKamokuCodeColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KanjoKamokuCode() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiHojoKamoku.KanjoKamokuCodeColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiHojoKamoku' にある列 'KanjoKamokuCode' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiHojoKamoku.KanjoKamokuCodeColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHojoKamokuCode() As Object
+            Get
+                Return Me(Me.tableM_ZaiHojoKamoku.HojoKamokuCodeColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiHojoKamoku.HojoKamokuCodeColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HojoKamokuCode() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiHojoKamoku.HojoKamokuCodeColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiHojoKamoku' にある列 'HojoKamokuCode' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiHojoKamoku.HojoKamokuCodeColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsHojoCodeNull() As Boolean
             Return Me.IsNull(Me.tableM_ZaiHojoKamoku.HojoCodeColumn.ColumnName)
         End Function
@@ -2322,6 +2470,54 @@ Partial Public Class ZaiHojoKamokuData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetLastUpdateTimeNull()
             Me(Me.tableM_ZaiHojoKamoku.LastUpdateTimeColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHjNenNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiHojoKamoku.HjNenColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHjNenNull()
+            Me(Me.tableM_ZaiHojoKamoku.HjNenColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKessanKbnNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiHojoKamoku.KessanKbnColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKessanKbnNull()
+            Me(Me.tableM_ZaiHojoKamoku.KessanKbnColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKanjoKamokuCodeNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiHojoKamoku.KanjoKamokuCodeColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKanjoKamokuCodeNull()
+            Me(Me.tableM_ZaiHojoKamoku.KanjoKamokuCodeColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHojoKamokuCodeNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiHojoKamoku.HojoKamokuCodeColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHojoKamokuCodeNull()
+            Me(Me.tableM_ZaiHojoKamoku.HojoKamokuCodeColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

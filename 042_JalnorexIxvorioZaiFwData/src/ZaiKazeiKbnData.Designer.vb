@@ -645,7 +645,7 @@ Partial Public Class ZaiKazeiKbnData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiKazeiKbnRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal KazeiYukoKbn As String, ByVal SeikyuYukoKbn As String, ByVal HyojiName1 As String, ByVal HyojiName3 As String, ByVal HyojiName2 As String, ByVal KazeiKbn As Integer, ByVal ShiwakeKazeiName As String, ByVal ZeiritsuTekiyoKikanFrom As Date, ByVal ZeiritsuTekiyoKikanTo As Date, ByVal ZeiritsuKbn As String, ByVal ShiwakeKazeiShiyoKbn As String, ByVal JigyobunruiKbn As Boolean, ByVal KamokuKazeiShiyoKbn As String, ByVal HojoKazeiShiyoKbn As String, ByVal KamokuKazeiName As String, ByVal HojoKazeiName As String, ByVal ShikibetsuKbn1 As String, ByVal ShikibetsuKbn2 As String, ByVal SortNumber As Integer, ByVal SearchKariYoso1 As String, ByVal SearchKariShikibetsuKbn1 As String, ByVal SearchKashiYoso1 As String, ByVal SearchKashiShikibetsuKbn1 As String, ByVal KamokuNaibuID As Integer, ByVal HojoNaibuID As Integer, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiKazeiKbnRow
+        Public Overloads Function AddM_ZaiKazeiKbnRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal KazeiYukoKbn As Boolean, ByVal SeikyuYukoKbn As Boolean, ByVal HyojiName1 As String, ByVal HyojiName3 As String, ByVal HyojiName2 As String, ByVal KazeiKbn As Integer, ByVal ShiwakeKazeiName As String, ByVal ZeiritsuTekiyoKikanFrom As Date, ByVal ZeiritsuTekiyoKikanTo As Date, ByVal ZeiritsuKbn As String, ByVal ShiwakeKazeiShiyoKbn As Boolean, ByVal JigyobunruiKbn As Boolean, ByVal KamokuKazeiShiyoKbn As Boolean, ByVal HojoKazeiShiyoKbn As Boolean, ByVal KamokuKazeiName As String, ByVal HojoKazeiName As String, ByVal ShikibetsuKbn1 As String, ByVal ShikibetsuKbn2 As String, ByVal SortNumber As Integer, ByVal SearchKariYoso1 As String, ByVal SearchKariShikibetsuKbn1 As String, ByVal SearchKashiYoso1 As String, ByVal SearchKashiShikibetsuKbn1 As String, ByVal KamokuNaibuID As Integer, ByVal HojoNaibuID As Integer, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiKazeiKbnRow
             Dim rowM_ZaiKazeiKbnRow As M_ZaiKazeiKbnRow = CType(Me.NewRow,M_ZaiKazeiKbnRow)
             Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, KazeiYukoKbn, SeikyuYukoKbn, HyojiName1, HyojiName3, HyojiName2, KazeiKbn, ShiwakeKazeiName, ZeiritsuTekiyoKikanFrom, ZeiritsuTekiyoKikanTo, ZeiritsuKbn, ShiwakeKazeiShiyoKbn, JigyobunruiKbn, KamokuKazeiShiyoKbn, HojoKazeiShiyoKbn, KamokuKazeiName, HojoKazeiName, ShikibetsuKbn1, ShikibetsuKbn2, SortNumber, SearchKariYoso1, SearchKariShikibetsuKbn1, SearchKashiYoso1, SearchKashiShikibetsuKbn1, KamokuNaibuID, HojoNaibuID, RowVersion, LastUpdateUserID, LastUpdateTime}
             rowM_ZaiKazeiKbnRow.ItemArray = columnValuesArray
@@ -715,9 +715,9 @@ Partial Public Class ZaiKazeiKbnData
             MyBase.Columns.Add(Me.columnJimushoID)
             Me.columnNaibuID = New Global.System.Data.DataColumn("NaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNaibuID)
-            Me.columnKazeiYukoKbn = New Global.System.Data.DataColumn("KazeiYukoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKazeiYukoKbn = New Global.System.Data.DataColumn("KazeiYukoKbn", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKazeiYukoKbn)
-            Me.columnSeikyuYukoKbn = New Global.System.Data.DataColumn("SeikyuYukoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSeikyuYukoKbn = New Global.System.Data.DataColumn("SeikyuYukoKbn", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSeikyuYukoKbn)
             Me.columnHyojiName1 = New Global.System.Data.DataColumn("HyojiName1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHyojiName1)
@@ -735,13 +735,13 @@ Partial Public Class ZaiKazeiKbnData
             MyBase.Columns.Add(Me.columnZeiritsuTekiyoKikanTo)
             Me.columnZeiritsuKbn = New Global.System.Data.DataColumn("ZeiritsuKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZeiritsuKbn)
-            Me.columnShiwakeKazeiShiyoKbn = New Global.System.Data.DataColumn("ShiwakeKazeiShiyoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShiwakeKazeiShiyoKbn = New Global.System.Data.DataColumn("ShiwakeKazeiShiyoKbn", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShiwakeKazeiShiyoKbn)
             Me.columnJigyobunruiKbn = New Global.System.Data.DataColumn("JigyobunruiKbn", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnJigyobunruiKbn)
-            Me.columnKamokuKazeiShiyoKbn = New Global.System.Data.DataColumn("KamokuKazeiShiyoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKamokuKazeiShiyoKbn = New Global.System.Data.DataColumn("KamokuKazeiShiyoKbn", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamokuKazeiShiyoKbn)
-            Me.columnHojoKazeiShiyoKbn = New Global.System.Data.DataColumn("HojoKazeiShiyoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnHojoKazeiShiyoKbn = New Global.System.Data.DataColumn("HojoKazeiShiyoKbn", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHojoKazeiShiyoKbn)
             Me.columnKamokuKazeiName = New Global.System.Data.DataColumn("KamokuKazeiName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamokuKazeiName)
@@ -966,10 +966,10 @@ Partial Public Class ZaiKazeiKbnData
             End Set
         End Property
         
-        Public Property KazeiYukoKbn() As String
+        Public Property KazeiYukoKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKazeiKbn.KazeiYukoKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_ZaiKazeiKbn.KazeiYukoKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKazeiKbn' にある列 'KazeiYukoKbn' の値は DBNull です。", e)
                 End Try
@@ -990,10 +990,10 @@ Partial Public Class ZaiKazeiKbnData
             End Set
         End Property
         
-        Public Property SeikyuYukoKbn() As String
+        Public Property SeikyuYukoKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKazeiKbn.SeikyuYukoKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_ZaiKazeiKbn.SeikyuYukoKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKazeiKbn' にある列 'SeikyuYukoKbn' の値は DBNull です。", e)
                 End Try
@@ -1202,10 +1202,10 @@ Partial Public Class ZaiKazeiKbnData
             End Set
         End Property
         
-        Public Property ShiwakeKazeiShiyoKbn() As String
+        Public Property ShiwakeKazeiShiyoKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKazeiKbn.ShiwakeKazeiShiyoKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_ZaiKazeiKbn.ShiwakeKazeiShiyoKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKazeiKbn' にある列 'ShiwakeKazeiShiyoKbn' の値は DBNull です。", e)
                 End Try
@@ -1250,10 +1250,10 @@ Partial Public Class ZaiKazeiKbnData
             End Set
         End Property
         
-        Public Property KamokuKazeiShiyoKbn() As String
+        Public Property KamokuKazeiShiyoKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKazeiKbn.KamokuKazeiShiyoKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_ZaiKazeiKbn.KamokuKazeiShiyoKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKazeiKbn' にある列 'KamokuKazeiShiyoKbn' の値は DBNull です。", e)
                 End Try
@@ -1274,10 +1274,10 @@ Partial Public Class ZaiKazeiKbnData
             End Set
         End Property
         
-        Public Property HojoKazeiShiyoKbn() As String
+        Public Property HojoKazeiShiyoKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKazeiKbn.HojoKazeiShiyoKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_ZaiKazeiKbn.HojoKazeiShiyoKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKazeiKbn' にある列 'HojoKazeiShiyoKbn' の値は DBNull です。", e)
                 End Try

@@ -545,7 +545,7 @@ Partial Public Class ZaiKazeiKbnGenponData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiKazeiKbnGenponRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal JigyobunruiKbn As Boolean, ByVal ShiwakeKazeiShiyoKbn As Boolean, ByVal ShiwakeKazeiName As String, ByVal KamokuKazeiShiyoKbn As Boolean, ByVal KamokuKazeiName As String, ByVal HojoKazeiName As String, ByVal KazeiKbn As Integer, ByVal KazeiYukoKbn As String, ByVal SeikyuYukoKbn As String, ByVal HyojiName1 As String, ByVal HyojiName2 As String, ByVal ShikibetsuKbn1 As String, ByVal ShikibetsuKbn2 As String, ByVal SortNumber As Integer, ByVal HojoKazeiShiyoKbn As Boolean, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiKazeiKbnGenponRow
+        Public Overloads Function AddM_ZaiKazeiKbnGenponRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal JigyobunruiKbn As Boolean, ByVal ShiwakeKazeiShiyoKbn As Boolean, ByVal ShiwakeKazeiName As String, ByVal KamokuKazeiShiyoKbn As Boolean, ByVal KamokuKazeiName As String, ByVal HojoKazeiName As String, ByVal KazeiKbn As Integer, ByVal KazeiYukoKbn As Boolean, ByVal SeikyuYukoKbn As Boolean, ByVal HyojiName1 As String, ByVal HyojiName2 As String, ByVal ShikibetsuKbn1 As String, ByVal ShikibetsuKbn2 As String, ByVal SortNumber As Integer, ByVal HojoKazeiShiyoKbn As Boolean, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiKazeiKbnGenponRow
             Dim rowM_ZaiKazeiKbnGenponRow As M_ZaiKazeiKbnGenponRow = CType(Me.NewRow,M_ZaiKazeiKbnGenponRow)
             Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, JigyobunruiKbn, ShiwakeKazeiShiyoKbn, ShiwakeKazeiName, KamokuKazeiShiyoKbn, KamokuKazeiName, HojoKazeiName, KazeiKbn, KazeiYukoKbn, SeikyuYukoKbn, HyojiName1, HyojiName2, ShikibetsuKbn1, ShikibetsuKbn2, SortNumber, HojoKazeiShiyoKbn, RowVersion, LastUpdateUserID, LastUpdateTime}
             rowM_ZaiKazeiKbnGenponRow.ItemArray = columnValuesArray
@@ -613,9 +613,9 @@ Partial Public Class ZaiKazeiKbnGenponData
             MyBase.Columns.Add(Me.columnHojoKazeiName)
             Me.columnKazeiKbn = New Global.System.Data.DataColumn("KazeiKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKazeiKbn)
-            Me.columnKazeiYukoKbn = New Global.System.Data.DataColumn("KazeiYukoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKazeiYukoKbn = New Global.System.Data.DataColumn("KazeiYukoKbn", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKazeiYukoKbn)
-            Me.columnSeikyuYukoKbn = New Global.System.Data.DataColumn("SeikyuYukoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSeikyuYukoKbn = New Global.System.Data.DataColumn("SeikyuYukoKbn", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSeikyuYukoKbn)
             Me.columnHyojiName1 = New Global.System.Data.DataColumn("HyojiName1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHyojiName1)
@@ -1002,10 +1002,10 @@ Partial Public Class ZaiKazeiKbnGenponData
             End Set
         End Property
         
-        Public Property KazeiYukoKbn() As String
+        Public Property KazeiYukoKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKazeiKbnGenpon.KazeiYukoKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_ZaiKazeiKbnGenpon.KazeiYukoKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKazeiKbnGenpon' にある列 'KazeiYukoKbn' の値は DBNull です。", e)
                 End Try
@@ -1026,10 +1026,10 @@ Partial Public Class ZaiKazeiKbnGenponData
             End Set
         End Property
         
-        Public Property SeikyuYukoKbn() As String
+        Public Property SeikyuYukoKbn() As Boolean
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKazeiKbnGenpon.SeikyuYukoKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_ZaiKazeiKbnGenpon.SeikyuYukoKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKazeiKbnGenpon' にある列 'SeikyuYukoKbn' の値は DBNull です。", e)
                 End Try

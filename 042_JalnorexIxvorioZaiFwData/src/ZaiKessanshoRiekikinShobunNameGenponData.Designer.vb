@@ -283,6 +283,12 @@ Partial Public Class ZaiKessanshoRiekikinShobunNameGenponData
         
         Private columnLastUpdateTime As Global.System.Data.DataColumn
         
+        Private columnKomokuID As Global.System.Data.DataColumn
+        
+        Private columnColumnName As Global.System.Data.DataColumn
+        
+        Private columnHikakuColumnName As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -359,6 +365,30 @@ Partial Public Class ZaiKessanshoRiekikinShobunNameGenponData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KomokuIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKomokuID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ColumnNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnColumnName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HikakuColumnNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHikakuColumnName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -395,9 +425,9 @@ Partial Public Class ZaiKessanshoRiekikinShobunNameGenponData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiKessanshoRiekikinShobunNameGenponRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiKessanshoRiekikinShobunNameGenponRow
+        Public Overloads Function AddM_ZaiKessanshoRiekikinShobunNameGenponRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date, ByVal KomokuID As String, ByVal ColumnName As String, ByVal HikakuColumnName As String) As M_ZaiKessanshoRiekikinShobunNameGenponRow
             Dim rowM_ZaiKessanshoRiekikinShobunNameGenponRow As M_ZaiKessanshoRiekikinShobunNameGenponRow = CType(Me.NewRow,M_ZaiKessanshoRiekikinShobunNameGenponRow)
-            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, RowVersion, LastUpdateUserID, LastUpdateTime}
+            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, RowVersion, LastUpdateUserID, LastUpdateTime, KomokuID, ColumnName, HikakuColumnName}
             rowM_ZaiKessanshoRiekikinShobunNameGenponRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowM_ZaiKessanshoRiekikinShobunNameGenponRow)
             Return rowM_ZaiKessanshoRiekikinShobunNameGenponRow
@@ -425,6 +455,9 @@ Partial Public Class ZaiKessanshoRiekikinShobunNameGenponData
             Me.columnRowVersion = MyBase.Columns("RowVersion")
             Me.columnLastUpdateUserID = MyBase.Columns("LastUpdateUserID")
             Me.columnLastUpdateTime = MyBase.Columns("LastUpdateTime")
+            Me.columnKomokuID = MyBase.Columns("KomokuID")
+            Me.columnColumnName = MyBase.Columns("ColumnName")
+            Me.columnHikakuColumnName = MyBase.Columns("HikakuColumnName")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -440,6 +473,12 @@ Partial Public Class ZaiKessanshoRiekikinShobunNameGenponData
             MyBase.Columns.Add(Me.columnLastUpdateUserID)
             Me.columnLastUpdateTime = New Global.System.Data.DataColumn("LastUpdateTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLastUpdateTime)
+            Me.columnKomokuID = New Global.System.Data.DataColumn("KomokuID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKomokuID)
+            Me.columnColumnName = New Global.System.Data.DataColumn("ColumnName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnColumnName)
+            Me.columnHikakuColumnName = New Global.System.Data.DataColumn("HikakuColumnName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHikakuColumnName)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -702,6 +741,78 @@ Partial Public Class ZaiKessanshoRiekikinShobunNameGenponData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKomokuID() As Object
+            Get
+                Return Me(Me.tableM_ZaiKessanshoRiekikinShobunNameGenpon.KomokuIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiKessanshoRiekikinShobunNameGenpon.KomokuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KomokuID() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKessanshoRiekikinShobunNameGenpon.KomokuIDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKessanshoRiekikinShobunNameGenpon' にある列 'KomokuID' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiKessanshoRiekikinShobunNameGenpon.KomokuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NColumnName() As Object
+            Get
+                Return Me(Me.tableM_ZaiKessanshoRiekikinShobunNameGenpon.ColumnNameColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiKessanshoRiekikinShobunNameGenpon.ColumnNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property ColumnName() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKessanshoRiekikinShobunNameGenpon.ColumnNameColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKessanshoRiekikinShobunNameGenpon' にある列 'ColumnName' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiKessanshoRiekikinShobunNameGenpon.ColumnNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHikakuColumnName() As Object
+            Get
+                Return Me(Me.tableM_ZaiKessanshoRiekikinShobunNameGenpon.HikakuColumnNameColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiKessanshoRiekikinShobunNameGenpon.HikakuColumnNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HikakuColumnName() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKessanshoRiekikinShobunNameGenpon.HikakuColumnNameColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKessanshoRiekikinShobunNameGenpon' にある列 'HikakuColumnName' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiKessanshoRiekikinShobunNameGenpon.HikakuColumnNameColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsJimushoIDNull() As Boolean
             Return Me.IsNull(Me.tableM_ZaiKessanshoRiekikinShobunNameGenpon.JimushoIDColumn.ColumnName)
         End Function
@@ -758,6 +869,42 @@ Partial Public Class ZaiKessanshoRiekikinShobunNameGenponData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetLastUpdateTimeNull()
             Me(Me.tableM_ZaiKessanshoRiekikinShobunNameGenpon.LastUpdateTimeColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKomokuIDNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiKessanshoRiekikinShobunNameGenpon.KomokuIDColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKomokuIDNull()
+            Me(Me.tableM_ZaiKessanshoRiekikinShobunNameGenpon.KomokuIDColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsColumnNameNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiKessanshoRiekikinShobunNameGenpon.ColumnNameColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetColumnNameNull()
+            Me(Me.tableM_ZaiKessanshoRiekikinShobunNameGenpon.ColumnNameColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHikakuColumnNameNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiKessanshoRiekikinShobunNameGenpon.HikakuColumnNameColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHikakuColumnNameNull()
+            Me(Me.tableM_ZaiKessanshoRiekikinShobunNameGenpon.HikakuColumnNameColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

@@ -715,7 +715,7 @@ Partial Public Class ZaiShikinGuriData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiShikinGuriRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal KiKbn As String, ByVal ShikinGuriCode As String, ByVal SetteiKbn As String, ByVal Tsuki13 As String, ByVal Tsuki12 As Integer, ByVal ShikinGuriJisseki13 As String, ByVal ShikinGuriJisseki13KessanNashi As String, ByVal GyoshuKbn As String, ByVal ShikinGuriJisseki1KessanNashi As String, ByVal ShikinGuriJisseki2KessanNashi As String, ByVal ShikinGuriJisseki3KessanNashi As String, ByVal ShikinGuriJisseki4KessanNashi As String, ByVal ShikinGuriJisseki5KessanNashi As String, ByVal ShikinGuriJisseki6KessanNashi As String, ByVal ShikinGuriJisseki7KessanNashi As String, ByVal ShikinGuriJisseki8KessanNashi As String, ByVal ShikinGuriJisseki9KessanNashi As String, ByVal ShikinGuriJisseki10KessanNashi As String, ByVal ShikinGuriJisseki11KessanNashi As String, ByVal ShikinGuriJisseki12KessanNashi As String, ByVal ShikinGuriJisseki1 As String, ByVal ShikinGuriJisseki2 As String, ByVal ShikinGuriJisseki3 As String, ByVal ShikinGuriJisseki4 As String, ByVal ShikinGuriJisseki5 As String, ByVal ShikinGuriJisseki6 As String, ByVal ShikinGuriJisseki7 As String, ByVal ShikinGuriJisseki8 As String, ByVal ShikinGuriJisseki9 As String, ByVal ShikinGuriJisseki10 As String, ByVal ShikinGuriJisseki11 As String, ByVal ShikinGuriJisseki12 As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiShikinGuriRow
+        Public Overloads Function AddM_ZaiShikinGuriRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal KiKbn As String, ByVal ShikinGuriCode As String, ByVal SetteiKbn As String, ByVal Tsuki13 As String, ByVal Tsuki12 As Integer, ByVal ShikinGuriJisseki13 As Decimal, ByVal ShikinGuriJisseki13KessanNashi As Decimal, ByVal GyoshuKbn As String, ByVal ShikinGuriJisseki1KessanNashi As Decimal, ByVal ShikinGuriJisseki2KessanNashi As Decimal, ByVal ShikinGuriJisseki3KessanNashi As Decimal, ByVal ShikinGuriJisseki4KessanNashi As Decimal, ByVal ShikinGuriJisseki5KessanNashi As Decimal, ByVal ShikinGuriJisseki6KessanNashi As Decimal, ByVal ShikinGuriJisseki7KessanNashi As Decimal, ByVal ShikinGuriJisseki8KessanNashi As Decimal, ByVal ShikinGuriJisseki9KessanNashi As Decimal, ByVal ShikinGuriJisseki10KessanNashi As Decimal, ByVal ShikinGuriJisseki11KessanNashi As Decimal, ByVal ShikinGuriJisseki12KessanNashi As Decimal, ByVal ShikinGuriJisseki1 As Decimal, ByVal ShikinGuriJisseki2 As Decimal, ByVal ShikinGuriJisseki3 As Decimal, ByVal ShikinGuriJisseki4 As Decimal, ByVal ShikinGuriJisseki5 As Decimal, ByVal ShikinGuriJisseki6 As Decimal, ByVal ShikinGuriJisseki7 As Decimal, ByVal ShikinGuriJisseki8 As Decimal, ByVal ShikinGuriJisseki9 As Decimal, ByVal ShikinGuriJisseki10 As Decimal, ByVal ShikinGuriJisseki11 As Decimal, ByVal ShikinGuriJisseki12 As Decimal, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiShikinGuriRow
             Dim rowM_ZaiShikinGuriRow As M_ZaiShikinGuriRow = CType(Me.NewRow,M_ZaiShikinGuriRow)
             Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, KiKbn, ShikinGuriCode, SetteiKbn, Tsuki13, Tsuki12, ShikinGuriJisseki13, ShikinGuriJisseki13KessanNashi, GyoshuKbn, ShikinGuriJisseki1KessanNashi, ShikinGuriJisseki2KessanNashi, ShikinGuriJisseki3KessanNashi, ShikinGuriJisseki4KessanNashi, ShikinGuriJisseki5KessanNashi, ShikinGuriJisseki6KessanNashi, ShikinGuriJisseki7KessanNashi, ShikinGuriJisseki8KessanNashi, ShikinGuriJisseki9KessanNashi, ShikinGuriJisseki10KessanNashi, ShikinGuriJisseki11KessanNashi, ShikinGuriJisseki12KessanNashi, ShikinGuriJisseki1, ShikinGuriJisseki2, ShikinGuriJisseki3, ShikinGuriJisseki4, ShikinGuriJisseki5, ShikinGuriJisseki6, ShikinGuriJisseki7, ShikinGuriJisseki8, ShikinGuriJisseki9, ShikinGuriJisseki10, ShikinGuriJisseki11, ShikinGuriJisseki12, RowVersion, LastUpdateUserID, LastUpdateTime}
             rowM_ZaiShikinGuriRow.ItemArray = columnValuesArray
@@ -802,59 +802,59 @@ Partial Public Class ZaiShikinGuriData
             MyBase.Columns.Add(Me.columnTsuki13)
             Me.columnTsuki12 = New Global.System.Data.DataColumn("Tsuki12", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsuki12)
-            Me.columnShikinGuriJisseki13 = New Global.System.Data.DataColumn("ShikinGuriJisseki13", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki13 = New Global.System.Data.DataColumn("ShikinGuriJisseki13", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki13)
-            Me.columnShikinGuriJisseki13KessanNashi = New Global.System.Data.DataColumn("ShikinGuriJisseki13KessanNashi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki13KessanNashi = New Global.System.Data.DataColumn("ShikinGuriJisseki13KessanNashi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki13KessanNashi)
             Me.columnGyoshuKbn = New Global.System.Data.DataColumn("GyoshuKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGyoshuKbn)
-            Me.columnShikinGuriJisseki1KessanNashi = New Global.System.Data.DataColumn("ShikinGuriJisseki1KessanNashi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki1KessanNashi = New Global.System.Data.DataColumn("ShikinGuriJisseki1KessanNashi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki1KessanNashi)
-            Me.columnShikinGuriJisseki2KessanNashi = New Global.System.Data.DataColumn("ShikinGuriJisseki2KessanNashi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki2KessanNashi = New Global.System.Data.DataColumn("ShikinGuriJisseki2KessanNashi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki2KessanNashi)
-            Me.columnShikinGuriJisseki3KessanNashi = New Global.System.Data.DataColumn("ShikinGuriJisseki3KessanNashi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki3KessanNashi = New Global.System.Data.DataColumn("ShikinGuriJisseki3KessanNashi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki3KessanNashi)
-            Me.columnShikinGuriJisseki4KessanNashi = New Global.System.Data.DataColumn("ShikinGuriJisseki4KessanNashi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki4KessanNashi = New Global.System.Data.DataColumn("ShikinGuriJisseki4KessanNashi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki4KessanNashi)
-            Me.columnShikinGuriJisseki5KessanNashi = New Global.System.Data.DataColumn("ShikinGuriJisseki5KessanNashi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki5KessanNashi = New Global.System.Data.DataColumn("ShikinGuriJisseki5KessanNashi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki5KessanNashi)
-            Me.columnShikinGuriJisseki6KessanNashi = New Global.System.Data.DataColumn("ShikinGuriJisseki6KessanNashi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki6KessanNashi = New Global.System.Data.DataColumn("ShikinGuriJisseki6KessanNashi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki6KessanNashi)
-            Me.columnShikinGuriJisseki7KessanNashi = New Global.System.Data.DataColumn("ShikinGuriJisseki7KessanNashi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki7KessanNashi = New Global.System.Data.DataColumn("ShikinGuriJisseki7KessanNashi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki7KessanNashi)
-            Me.columnShikinGuriJisseki8KessanNashi = New Global.System.Data.DataColumn("ShikinGuriJisseki8KessanNashi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki8KessanNashi = New Global.System.Data.DataColumn("ShikinGuriJisseki8KessanNashi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki8KessanNashi)
-            Me.columnShikinGuriJisseki9KessanNashi = New Global.System.Data.DataColumn("ShikinGuriJisseki9KessanNashi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki9KessanNashi = New Global.System.Data.DataColumn("ShikinGuriJisseki9KessanNashi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki9KessanNashi)
-            Me.columnShikinGuriJisseki10KessanNashi = New Global.System.Data.DataColumn("ShikinGuriJisseki10KessanNashi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki10KessanNashi = New Global.System.Data.DataColumn("ShikinGuriJisseki10KessanNashi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki10KessanNashi)
-            Me.columnShikinGuriJisseki11KessanNashi = New Global.System.Data.DataColumn("ShikinGuriJisseki11KessanNashi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki11KessanNashi = New Global.System.Data.DataColumn("ShikinGuriJisseki11KessanNashi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki11KessanNashi)
-            Me.columnShikinGuriJisseki12KessanNashi = New Global.System.Data.DataColumn("ShikinGuriJisseki12KessanNashi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki12KessanNashi = New Global.System.Data.DataColumn("ShikinGuriJisseki12KessanNashi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki12KessanNashi)
-            Me.columnShikinGuriJisseki1 = New Global.System.Data.DataColumn("ShikinGuriJisseki1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki1 = New Global.System.Data.DataColumn("ShikinGuriJisseki1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki1)
-            Me.columnShikinGuriJisseki2 = New Global.System.Data.DataColumn("ShikinGuriJisseki2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki2 = New Global.System.Data.DataColumn("ShikinGuriJisseki2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki2)
-            Me.columnShikinGuriJisseki3 = New Global.System.Data.DataColumn("ShikinGuriJisseki3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki3 = New Global.System.Data.DataColumn("ShikinGuriJisseki3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki3)
-            Me.columnShikinGuriJisseki4 = New Global.System.Data.DataColumn("ShikinGuriJisseki4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki4 = New Global.System.Data.DataColumn("ShikinGuriJisseki4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki4)
-            Me.columnShikinGuriJisseki5 = New Global.System.Data.DataColumn("ShikinGuriJisseki5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki5 = New Global.System.Data.DataColumn("ShikinGuriJisseki5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki5)
-            Me.columnShikinGuriJisseki6 = New Global.System.Data.DataColumn("ShikinGuriJisseki6", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki6 = New Global.System.Data.DataColumn("ShikinGuriJisseki6", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki6)
-            Me.columnShikinGuriJisseki7 = New Global.System.Data.DataColumn("ShikinGuriJisseki7", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki7 = New Global.System.Data.DataColumn("ShikinGuriJisseki7", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki7)
-            Me.columnShikinGuriJisseki8 = New Global.System.Data.DataColumn("ShikinGuriJisseki8", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki8 = New Global.System.Data.DataColumn("ShikinGuriJisseki8", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki8)
-            Me.columnShikinGuriJisseki9 = New Global.System.Data.DataColumn("ShikinGuriJisseki9", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki9 = New Global.System.Data.DataColumn("ShikinGuriJisseki9", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki9)
-            Me.columnShikinGuriJisseki10 = New Global.System.Data.DataColumn("ShikinGuriJisseki10", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki10 = New Global.System.Data.DataColumn("ShikinGuriJisseki10", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki10)
-            Me.columnShikinGuriJisseki11 = New Global.System.Data.DataColumn("ShikinGuriJisseki11", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki11 = New Global.System.Data.DataColumn("ShikinGuriJisseki11", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki11)
-            Me.columnShikinGuriJisseki12 = New Global.System.Data.DataColumn("ShikinGuriJisseki12", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShikinGuriJisseki12 = New Global.System.Data.DataColumn("ShikinGuriJisseki12", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikinGuriJisseki12)
             Me.columnRowVersion = New Global.System.Data.DataColumn("RowVersion", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRowVersion)
@@ -1170,10 +1170,10 @@ Partial Public Class ZaiShikinGuriData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki13() As String
+        Public Property ShikinGuriJisseki13() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki13Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki13Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShikinGuri' にある列 'ShikinGuriJisseki13' の値は DBNull です。", e)
                 End Try
@@ -1194,10 +1194,10 @@ Partial Public Class ZaiShikinGuriData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki13KessanNashi() As String
+        Public Property ShikinGuriJisseki13KessanNashi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki13KessanNashiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki13KessanNashiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShikinGuri' にある列 'ShikinGuriJisseki13KessanNashi' の値は DBNull です。", e)
                 End Try
@@ -1242,10 +1242,10 @@ Partial Public Class ZaiShikinGuriData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki1KessanNashi() As String
+        Public Property ShikinGuriJisseki1KessanNashi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki1KessanNashiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki1KessanNashiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShikinGuri' にある列 'ShikinGuriJisseki1KessanNashi' の値は DBNull です。", e)
                 End Try
@@ -1266,10 +1266,10 @@ Partial Public Class ZaiShikinGuriData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki2KessanNashi() As String
+        Public Property ShikinGuriJisseki2KessanNashi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki2KessanNashiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki2KessanNashiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShikinGuri' にある列 'ShikinGuriJisseki2KessanNashi' の値は DBNull です。", e)
                 End Try
@@ -1290,10 +1290,10 @@ Partial Public Class ZaiShikinGuriData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki3KessanNashi() As String
+        Public Property ShikinGuriJisseki3KessanNashi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki3KessanNashiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki3KessanNashiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShikinGuri' にある列 'ShikinGuriJisseki3KessanNashi' の値は DBNull です。", e)
                 End Try
@@ -1314,10 +1314,10 @@ Partial Public Class ZaiShikinGuriData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki4KessanNashi() As String
+        Public Property ShikinGuriJisseki4KessanNashi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki4KessanNashiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki4KessanNashiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShikinGuri' にある列 'ShikinGuriJisseki4KessanNashi' の値は DBNull です。", e)
                 End Try
@@ -1338,10 +1338,10 @@ Partial Public Class ZaiShikinGuriData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki5KessanNashi() As String
+        Public Property ShikinGuriJisseki5KessanNashi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki5KessanNashiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki5KessanNashiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShikinGuri' にある列 'ShikinGuriJisseki5KessanNashi' の値は DBNull です。", e)
                 End Try
@@ -1362,10 +1362,10 @@ Partial Public Class ZaiShikinGuriData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki6KessanNashi() As String
+        Public Property ShikinGuriJisseki6KessanNashi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki6KessanNashiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki6KessanNashiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShikinGuri' にある列 'ShikinGuriJisseki6KessanNashi' の値は DBNull です。", e)
                 End Try
@@ -1386,10 +1386,10 @@ Partial Public Class ZaiShikinGuriData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki7KessanNashi() As String
+        Public Property ShikinGuriJisseki7KessanNashi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki7KessanNashiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki7KessanNashiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShikinGuri' にある列 'ShikinGuriJisseki7KessanNashi' の値は DBNull です。", e)
                 End Try
@@ -1410,10 +1410,10 @@ Partial Public Class ZaiShikinGuriData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki8KessanNashi() As String
+        Public Property ShikinGuriJisseki8KessanNashi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki8KessanNashiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki8KessanNashiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShikinGuri' にある列 'ShikinGuriJisseki8KessanNashi' の値は DBNull です。", e)
                 End Try
@@ -1434,10 +1434,10 @@ Partial Public Class ZaiShikinGuriData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki9KessanNashi() As String
+        Public Property ShikinGuriJisseki9KessanNashi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki9KessanNashiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki9KessanNashiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShikinGuri' にある列 'ShikinGuriJisseki9KessanNashi' の値は DBNull です。", e)
                 End Try
@@ -1458,10 +1458,10 @@ Partial Public Class ZaiShikinGuriData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki10KessanNashi() As String
+        Public Property ShikinGuriJisseki10KessanNashi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki10KessanNashiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki10KessanNashiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShikinGuri' にある列 'ShikinGuriJisseki10KessanNashi' の値は DBNull です。", e)
                 End Try
@@ -1482,10 +1482,10 @@ Partial Public Class ZaiShikinGuriData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki11KessanNashi() As String
+        Public Property ShikinGuriJisseki11KessanNashi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki11KessanNashiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki11KessanNashiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShikinGuri' にある列 'ShikinGuriJisseki11KessanNashi' の値は DBNull です。", e)
                 End Try
@@ -1506,10 +1506,10 @@ Partial Public Class ZaiShikinGuriData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki12KessanNashi() As String
+        Public Property ShikinGuriJisseki12KessanNashi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki12KessanNashiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki12KessanNashiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShikinGuri' にある列 'ShikinGuriJisseki12KessanNashi' の値は DBNull です。", e)
                 End Try
@@ -1530,10 +1530,10 @@ Partial Public Class ZaiShikinGuriData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki1() As String
+        Public Property ShikinGuriJisseki1() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki1Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShikinGuri' にある列 'ShikinGuriJisseki1' の値は DBNull です。", e)
                 End Try
@@ -1554,10 +1554,10 @@ Partial Public Class ZaiShikinGuriData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki2() As String
+        Public Property ShikinGuriJisseki2() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki2Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki2Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShikinGuri' にある列 'ShikinGuriJisseki2' の値は DBNull です。", e)
                 End Try
@@ -1578,10 +1578,10 @@ Partial Public Class ZaiShikinGuriData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki3() As String
+        Public Property ShikinGuriJisseki3() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki3Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki3Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShikinGuri' にある列 'ShikinGuriJisseki3' の値は DBNull です。", e)
                 End Try
@@ -1602,10 +1602,10 @@ Partial Public Class ZaiShikinGuriData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki4() As String
+        Public Property ShikinGuriJisseki4() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki4Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki4Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShikinGuri' にある列 'ShikinGuriJisseki4' の値は DBNull です。", e)
                 End Try
@@ -1626,10 +1626,10 @@ Partial Public Class ZaiShikinGuriData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki5() As String
+        Public Property ShikinGuriJisseki5() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki5Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki5Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShikinGuri' にある列 'ShikinGuriJisseki5' の値は DBNull です。", e)
                 End Try
@@ -1650,10 +1650,10 @@ Partial Public Class ZaiShikinGuriData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki6() As String
+        Public Property ShikinGuriJisseki6() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki6Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki6Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShikinGuri' にある列 'ShikinGuriJisseki6' の値は DBNull です。", e)
                 End Try
@@ -1674,10 +1674,10 @@ Partial Public Class ZaiShikinGuriData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki7() As String
+        Public Property ShikinGuriJisseki7() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki7Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki7Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShikinGuri' にある列 'ShikinGuriJisseki7' の値は DBNull です。", e)
                 End Try
@@ -1698,10 +1698,10 @@ Partial Public Class ZaiShikinGuriData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki8() As String
+        Public Property ShikinGuriJisseki8() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki8Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki8Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShikinGuri' にある列 'ShikinGuriJisseki8' の値は DBNull です。", e)
                 End Try
@@ -1722,10 +1722,10 @@ Partial Public Class ZaiShikinGuriData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki9() As String
+        Public Property ShikinGuriJisseki9() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki9Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki9Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShikinGuri' にある列 'ShikinGuriJisseki9' の値は DBNull です。", e)
                 End Try
@@ -1746,10 +1746,10 @@ Partial Public Class ZaiShikinGuriData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki10() As String
+        Public Property ShikinGuriJisseki10() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki10Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki10Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShikinGuri' にある列 'ShikinGuriJisseki10' の値は DBNull です。", e)
                 End Try
@@ -1770,10 +1770,10 @@ Partial Public Class ZaiShikinGuriData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki11() As String
+        Public Property ShikinGuriJisseki11() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki11Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki11Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShikinGuri' にある列 'ShikinGuriJisseki11' の値は DBNull です。", e)
                 End Try
@@ -1794,10 +1794,10 @@ Partial Public Class ZaiShikinGuriData
             End Set
         End Property
         
-        Public Property ShikinGuriJisseki12() As String
+        Public Property ShikinGuriJisseki12() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki12Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiShikinGuri.ShikinGuriJisseki12Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShikinGuri' にある列 'ShikinGuriJisseki12' の値は DBNull です。", e)
                 End Try

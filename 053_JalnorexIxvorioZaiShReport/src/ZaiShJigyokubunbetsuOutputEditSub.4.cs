@@ -5,14 +5,10 @@ using Microsoft.VisualBasic;
 using GrapeCity.ActiveReports.Data;
 using GrapeCity.ActiveReports.SectionReportModel;
 using ExcelCreator2;
-using Jalnorex.Ixvorio.Framework.Window.Form.Report;
-using Jalnorex.Ixvorio.Framework.Window.Form.Exceptions;
-using Jalnorex.Ixvorio.Framework.Configuration.Adapter;
 using Jalnorex.Ixvorio.Framework.Library;
 using Jalnorex.Ixvorio.Framework.Report.Engine;
 using Jalnorex.Ixvorio.Framework.Data;
 using Jalnorex.Ixvorio.Framework.Library.Attribute;
-using Jalnorex.Ixvorio.Framework.Window.Form.Print.ARForm;
 using Jalnorex.Ixvorio.Zai.Fw.Report;
 using Jalnorex.Ixvorio.Zai.Sh.Data;
 
@@ -325,7 +321,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
 					}
 				}
 			}
-			SetLineWeight(Line11, FwkConst.LineWeight.LEVEL2);
+			SetLineWeight(Line11, FwkConst.LineWeight.Level2);
 
 			// Advance after filling every control so the next Detail_Format call reads the next
 			// filtered row; the count of calls must match the row count or Rows[] throws.

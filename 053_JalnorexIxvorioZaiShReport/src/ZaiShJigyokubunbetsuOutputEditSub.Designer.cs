@@ -15,8 +15,6 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
     using GrapeCity.ActiveReports.SectionReportModel;
 
 
-    using Jalnorex.Ixvorio.Framework.Library.Report;
-    using Jalnorex.Ixvorio.Framework.Library.Exceptions;
     using Jalnorex.Ixvorio.Framework.Library.Attribute;
 
     /// <summary>

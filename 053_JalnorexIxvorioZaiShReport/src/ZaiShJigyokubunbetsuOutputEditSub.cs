@@ -1,5 +1,4 @@
 using GrapeCity.ActiveReports;
-using Jalnorex.Ixvorio.Framework.Controls;
 using Jalnorex.Ixvorio.Framework.Library.Attribute;
 using System.Data;
 

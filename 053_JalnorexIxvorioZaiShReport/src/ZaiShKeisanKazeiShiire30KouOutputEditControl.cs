@@ -39,7 +39,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             customInfo = (ZaiShKeisanOutputResultData)this.OutputInfo.Customize;
 
             //ReportEdit に渡す主計課税用配分区分
-            customInfo.ShohizeiUchiwakeID = ZaiShConst.ShohizeiUchiwakeID.KazeiShiire30Kou;
+            customInfo.ShohizeiUchiwakeID = ZaiShConst.ShohizeiUchiwakeID.KazeiShiire30PerKojo;
 
             //対象行を検索して、ReportEdit に投げ出力する
             for (int ii = 0; ii <= customInfo.KeisanOutputMeisaiDs[(int)customInfo.ShohizeiUchiwakeID].Count - 1; ii++)

@@ -36,7 +36,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             customInfo = (ZaiShKeisanOutputResultData)this.OutputInfo.Customize;
 
             //ReportEdit に渡す主計課税用配分区分
-            customInfo.ShohizeiUchiwakeID = ZaiShConst.ShohizeiUchiwakeID.KazeiShiireHenkan30Kou;
+            customInfo.ShohizeiUchiwakeID = ZaiShConst.ShohizeiUchiwakeID.KazeiShiireHenkan30PerKojo;
 
             //対象行を検索して、ReportEdit に投げ出力する
             for (int ii = 0; ii <= customInfo.KeisanOutputMeisaiDs[(int)customInfo.ShohizeiUchiwakeID].Count - 1; ii++)

@@ -54,7 +54,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             customInfo = (ZaiShKeisanOutputResultData)OutputInfo.Customize;
 
             // 消費税内訳ID（合計）を設定する
-            customInfo.ShohizeiUchiwakeID = ZaiShConst.ShohizeiUchiwakeID.Gokei;
+            customInfo.ShohizeiUchiwakeID = ZaiShConst.ShohizeiUchiwakeID.Tanaoroshi;
 
             // 分割期間分だけ単純仕入帳票を作成する
             for (int j = 0; j <= customInfo.KeisanOutputMeisaiDs[(int)customInfo.ShohizeiUchiwakeID].Count - 1; j++)

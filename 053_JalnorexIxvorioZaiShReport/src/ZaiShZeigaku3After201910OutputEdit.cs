@@ -2,12 +2,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
 {
 	using System;
 	using GrapeCity.ActiveReports.SectionReportModel;
-	using Jalnorex.Ixvorio.Framework.Data.DBUtil;
-	using Jalnorex.Ixvorio.Framework.Data.DSUtil;
-	using Jalnorex.Ixvorio.Framework.Exceptions;
-	using Jalnorex.Ixvorio.Framework.Exceptions.Logic;
 	using Jalnorex.Ixvorio.Framework.Library;
-	using Jalnorex.Ixvorio.Framework.Util;
 	using Jalnorex.Ixvorio.Zai.Fw.Report;
 	using Jalnorex.Ixvorio.Zai.Sh.Data;
 	using Information = Microsoft.VisualBasic.Information;

@@ -38,7 +38,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
 
             // YoshiKbn values below 3 select the older two-part listing, where both parts always
             // print; 3 and above select the three-part listing under the October 2019 rules.
-            if (data.YoshiKbn.NInt() < 3)
+            if (NullReplace.NInt(data.YoshiKbn) < 3)
             {
                 //経過措置前帳票編集制御呼出
 

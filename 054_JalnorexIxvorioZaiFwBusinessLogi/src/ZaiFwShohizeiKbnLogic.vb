@@ -404,8 +404,8 @@ Public Class ZaiFwShohizeiKbnLogic
 
         ' Selection sort by SortNumber, applied only for Shiwake and SaimokuHoji. It is not
         ' stable, so rows with equal SortNumber may leave table order. Kamoku and Hojo lists
-        ' keep table order.
-        If shoriKbn.Equals(ZaiFwConst.ShoriKbnShiwake) OrElse shoriKbn.Equals(ZaiFwConst.ShoriKbnSaimokuHoji) Then
+        ' keep table order. When no row matched, result is still Nothing and there is nothing to sort.
+        If result IsNot Nothing AndAlso (shoriKbn.Equals(ZaiFwConst.ShoriKbnShiwake) OrElse shoriKbn.Equals(ZaiFwConst.ShoriKbnSaimokuHoji)) Then
             For i As Integer = 0 To result.Length - 2
                 Dim sortNumberMin As Integer = i
                 For j As Integer = i + 1 To result.Length - 1

@@ -309,6 +309,10 @@ Partial Public Class CZaiCSVKessanshoData
         
         Private columneTaxRepeatSetKbn As Global.System.Data.DataColumn
         
+        Private columnRepeatNaibuNum As Global.System.Data.DataColumn
+        
+        Private columnItemNumber As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -489,6 +493,22 @@ Partial Public Class CZaiCSVKessanshoData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RepeatNaibuNumColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRepeatNaibuNum
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ItemNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -525,9 +545,9 @@ Partial Public Class CZaiCSVKessanshoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiCSVKessanshoRow(ByVal HyoKbn As Integer, ByVal Renban As Integer, ByVal DataType As String, ByVal Indent As Integer, ByVal Code As String, ByVal Name As String, ByVal YosoKbn As String, ByVal Kingaku As Decimal, ByVal Naiyo As String, ByVal eTaxIndustry As String, ByVal eTaxCategory As String, ByVal eTaxCode As String, ByVal eTaxInputNumber As Integer, ByVal eTaxKamokuName As String, ByVal eTaxElementName As String, ByVal eTaxChukiContentCode As String, ByVal eTaxChukiContentName As String, ByVal eTaxRepeatSetKbn As Integer) As C_ZaiCSVKessanshoRow
+        Public Overloads Function AddC_ZaiCSVKessanshoRow(ByVal HyoKbn As Integer, ByVal Renban As Integer, ByVal DataType As String, ByVal Indent As Integer, ByVal Code As String, ByVal Name As String, ByVal YosoKbn As String, ByVal Kingaku As Decimal, ByVal Naiyo As String, ByVal eTaxIndustry As String, ByVal eTaxCategory As String, ByVal eTaxCode As String, ByVal eTaxInputNumber As Integer, ByVal eTaxKamokuName As String, ByVal eTaxElementName As String, ByVal eTaxChukiContentCode As String, ByVal eTaxChukiContentName As String, ByVal eTaxRepeatSetKbn As Integer, ByVal RepeatNaibuNum As Integer, ByVal ItemNumber As Integer) As C_ZaiCSVKessanshoRow
             Dim rowC_ZaiCSVKessanshoRow As C_ZaiCSVKessanshoRow = CType(Me.NewRow,C_ZaiCSVKessanshoRow)
-            Dim columnValuesArray() As Object = New Object() {HyoKbn, Renban, DataType, Indent, Code, Name, YosoKbn, Kingaku, Naiyo, eTaxIndustry, eTaxCategory, eTaxCode, eTaxInputNumber, eTaxKamokuName, eTaxElementName, eTaxChukiContentCode, eTaxChukiContentName, eTaxRepeatSetKbn}
+            Dim columnValuesArray() As Object = New Object() {HyoKbn, Renban, DataType, Indent, Code, Name, YosoKbn, Kingaku, Naiyo, eTaxIndustry, eTaxCategory, eTaxCode, eTaxInputNumber, eTaxKamokuName, eTaxElementName, eTaxChukiContentCode, eTaxChukiContentName, eTaxRepeatSetKbn, RepeatNaibuNum, ItemNumber}
             rowC_ZaiCSVKessanshoRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowC_ZaiCSVKessanshoRow)
             Return rowC_ZaiCSVKessanshoRow
@@ -568,6 +588,8 @@ Partial Public Class CZaiCSVKessanshoData
             Me.columneTaxChukiContentCode = MyBase.Columns("eTaxChukiContentCode")
             Me.columneTaxChukiContentName = MyBase.Columns("eTaxChukiContentName")
             Me.columneTaxRepeatSetKbn = MyBase.Columns("eTaxRepeatSetKbn")
+            Me.columnRepeatNaibuNum = MyBase.Columns("RepeatNaibuNum")
+            Me.columnItemNumber = MyBase.Columns("ItemNumber")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -609,6 +631,10 @@ Partial Public Class CZaiCSVKessanshoData
             MyBase.Columns.Add(Me.columneTaxChukiContentName)
             Me.columneTaxRepeatSetKbn = New Global.System.Data.DataColumn("eTaxRepeatSetKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columneTaxRepeatSetKbn)
+            Me.columnRepeatNaibuNum = New Global.System.Data.DataColumn("RepeatNaibuNum", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRepeatNaibuNum)
+            Me.columnItemNumber = New Global.System.Data.DataColumn("ItemNumber", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemNumber)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1183,6 +1209,54 @@ Partial Public Class CZaiCSVKessanshoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NRepeatNaibuNum() As Object
+            Get
+                Return Me(Me.tableC_ZaiCSVKessansho.RepeatNaibuNumColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiCSVKessansho.RepeatNaibuNumColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property RepeatNaibuNum() As Integer
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiCSVKessansho.RepeatNaibuNumColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCSVKessansho' にある列 'RepeatNaibuNum' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiCSVKessansho.RepeatNaibuNumColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NItemNumber() As Object
+            Get
+                Return Me(Me.tableC_ZaiCSVKessansho.ItemNumberColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiCSVKessansho.ItemNumberColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property ItemNumber() As Integer
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiCSVKessansho.ItemNumberColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCSVKessansho' にある列 'ItemNumber' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiCSVKessansho.ItemNumberColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsHyoKbnNull() As Boolean
             Return Me.IsNull(Me.tableC_ZaiCSVKessansho.HyoKbnColumn.ColumnName)
         End Function
@@ -1395,6 +1469,30 @@ Partial Public Class CZaiCSVKessanshoData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SeteTaxRepeatSetKbnNull()
             Me(Me.tableC_ZaiCSVKessansho.eTaxRepeatSetKbnColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsRepeatNaibuNumNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiCSVKessansho.RepeatNaibuNumColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetRepeatNaibuNumNull()
+            Me(Me.tableC_ZaiCSVKessansho.RepeatNaibuNumColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsItemNumberNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiCSVKessansho.ItemNumberColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetItemNumberNull()
+            Me(Me.tableC_ZaiCSVKessansho.ItemNumberColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

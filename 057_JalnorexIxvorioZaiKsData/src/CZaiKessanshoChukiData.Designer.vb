@@ -283,6 +283,8 @@ Partial Public Class CZaiKessanshoChukiData
         
         Private columnChukiNaiyo As Global.System.Data.DataColumn
         
+        Private columnNumbering As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -359,6 +361,14 @@ Partial Public Class CZaiKessanshoChukiData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NumberingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNumbering
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -395,9 +405,9 @@ Partial Public Class CZaiKessanshoChukiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiKessanshoChukiRow(ByVal DaiKomokuID As String, ByVal DaiKomokuName As String, ByVal ShoKomokuID As String, ByVal ShoKomokuName As String, ByVal ChukiNaiyo As String) As C_ZaiKessanshoChukiRow
+        Public Overloads Function AddC_ZaiKessanshoChukiRow(ByVal DaiKomokuID As String, ByVal DaiKomokuName As String, ByVal ShoKomokuID As String, ByVal ShoKomokuName As String, ByVal ChukiNaiyo As String, ByVal Numbering As String) As C_ZaiKessanshoChukiRow
             Dim rowC_ZaiKessanshoChukiRow As C_ZaiKessanshoChukiRow = CType(Me.NewRow,C_ZaiKessanshoChukiRow)
-            Dim columnValuesArray() As Object = New Object() {DaiKomokuID, DaiKomokuName, ShoKomokuID, ShoKomokuName, ChukiNaiyo}
+            Dim columnValuesArray() As Object = New Object() {DaiKomokuID, DaiKomokuName, ShoKomokuID, ShoKomokuName, ChukiNaiyo, Numbering}
             rowC_ZaiKessanshoChukiRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowC_ZaiKessanshoChukiRow)
             Return rowC_ZaiKessanshoChukiRow
@@ -425,6 +435,7 @@ Partial Public Class CZaiKessanshoChukiData
             Me.columnShoKomokuID = MyBase.Columns("ShoKomokuID")
             Me.columnShoKomokuName = MyBase.Columns("ShoKomokuName")
             Me.columnChukiNaiyo = MyBase.Columns("ChukiNaiyo")
+            Me.columnNumbering = MyBase.Columns("Numbering")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -440,6 +451,8 @@ Partial Public Class CZaiKessanshoChukiData
             MyBase.Columns.Add(Me.columnShoKomokuName)
             Me.columnChukiNaiyo = New Global.System.Data.DataColumn("ChukiNaiyo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnChukiNaiyo)
+            Me.columnNumbering = New Global.System.Data.DataColumn("Numbering", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNumbering)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -702,6 +715,30 @@ Partial Public Class CZaiKessanshoChukiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NNumbering() As Object
+            Get
+                Return Me(Me.tableC_ZaiKessanshoChuki.NumberingColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKessanshoChuki.NumberingColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Numbering() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanshoChuki.NumberingColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoChuki' にある列 'Numbering' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKessanshoChuki.NumberingColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsDaiKomokuIDNull() As Boolean
             Return Me.IsNull(Me.tableC_ZaiKessanshoChuki.DaiKomokuIDColumn.ColumnName)
         End Function
@@ -758,6 +795,18 @@ Partial Public Class CZaiKessanshoChukiData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetChukiNaiyoNull()
             Me(Me.tableC_ZaiKessanshoChuki.ChukiNaiyoColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNumberingNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKessanshoChuki.NumberingColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNumberingNull()
+            Me(Me.tableC_ZaiKessanshoChuki.NumberingColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

@@ -309,6 +309,8 @@ Partial Public Class CZaiKessanshoKabuYokoHyouData
         
         Private columnLineItemName As Global.System.Data.DataColumn
         
+        Private columnLevel As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -489,6 +491,14 @@ Partial Public Class CZaiKessanshoKabuYokoHyouData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property LevelColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLevel
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -525,9 +535,9 @@ Partial Public Class CZaiKessanshoKabuYokoHyouData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiKessanshoKabuYokoHyouRow(ByVal Shihonkin As Decimal, ByVal ShihonJunbikin As Decimal, ByVal SonotaShihonjoyokin As Decimal, ByVal ShihonjoyokinGokei As Decimal, ByVal RiekiJunbikin As Decimal, ByVal Tsumitatekin1 As Decimal, ByVal Tsumitatekin2 As Decimal, ByVal KurinobeRiekiJoyokin As Decimal, ByVal RiekiJoyokinGokei As Decimal, ByVal JikoKabusiki As Decimal, ByVal KabunushiShihonGokei As Decimal, ByVal SonotaYukashokenHyokasagakukin As Decimal, ByVal KurinobeHedgeSonneki As Decimal, ByVal HyokaKansanSagakutoGokei As Decimal, ByVal ShinkabuYoyakuken As Decimal, ByVal JunShisanGokei As Decimal, ByVal KasenKbn As String, ByVal LineItemName As String) As C_ZaiKessanshoKabuYokoHyouRow
+        Public Overloads Function AddC_ZaiKessanshoKabuYokoHyouRow(ByVal Shihonkin As Decimal, ByVal ShihonJunbikin As Decimal, ByVal SonotaShihonjoyokin As Decimal, ByVal ShihonjoyokinGokei As Decimal, ByVal RiekiJunbikin As Decimal, ByVal Tsumitatekin1 As Decimal, ByVal Tsumitatekin2 As Decimal, ByVal KurinobeRiekiJoyokin As Decimal, ByVal RiekiJoyokinGokei As Decimal, ByVal JikoKabusiki As Decimal, ByVal KabunushiShihonGokei As Decimal, ByVal SonotaYukashokenHyokasagakukin As Decimal, ByVal KurinobeHedgeSonneki As Decimal, ByVal HyokaKansanSagakutoGokei As Decimal, ByVal ShinkabuYoyakuken As Decimal, ByVal JunShisanGokei As Decimal, ByVal KasenKbn As String, ByVal LineItemName As String, ByVal Level As Integer) As C_ZaiKessanshoKabuYokoHyouRow
             Dim rowC_ZaiKessanshoKabuYokoHyouRow As C_ZaiKessanshoKabuYokoHyouRow = CType(Me.NewRow,C_ZaiKessanshoKabuYokoHyouRow)
-            Dim columnValuesArray() As Object = New Object() {Shihonkin, ShihonJunbikin, SonotaShihonjoyokin, ShihonjoyokinGokei, RiekiJunbikin, Tsumitatekin1, Tsumitatekin2, KurinobeRiekiJoyokin, RiekiJoyokinGokei, JikoKabusiki, KabunushiShihonGokei, SonotaYukashokenHyokasagakukin, KurinobeHedgeSonneki, HyokaKansanSagakutoGokei, ShinkabuYoyakuken, JunShisanGokei, KasenKbn, LineItemName}
+            Dim columnValuesArray() As Object = New Object() {Shihonkin, ShihonJunbikin, SonotaShihonjoyokin, ShihonjoyokinGokei, RiekiJunbikin, Tsumitatekin1, Tsumitatekin2, KurinobeRiekiJoyokin, RiekiJoyokinGokei, JikoKabusiki, KabunushiShihonGokei, SonotaYukashokenHyokasagakukin, KurinobeHedgeSonneki, HyokaKansanSagakutoGokei, ShinkabuYoyakuken, JunShisanGokei, KasenKbn, LineItemName, Level}
             rowC_ZaiKessanshoKabuYokoHyouRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowC_ZaiKessanshoKabuYokoHyouRow)
             Return rowC_ZaiKessanshoKabuYokoHyouRow
@@ -568,6 +578,7 @@ Partial Public Class CZaiKessanshoKabuYokoHyouData
             Me.columnJunShisanGokei = MyBase.Columns("JunShisanGokei")
             Me.columnKasenKbn = MyBase.Columns("KasenKbn")
             Me.columnLineItemName = MyBase.Columns("LineItemName")
+            Me.columnLevel = MyBase.Columns("Level")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -609,6 +620,8 @@ Partial Public Class CZaiKessanshoKabuYokoHyouData
             MyBase.Columns.Add(Me.columnKasenKbn)
             Me.columnLineItemName = New Global.System.Data.DataColumn("LineItemName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLineItemName)
+            Me.columnLevel = New Global.System.Data.DataColumn("Level", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLevel)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1183,6 +1196,30 @@ Partial Public Class CZaiKessanshoKabuYokoHyouData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NLevel() As Object
+            Get
+                Return Me(Me.tableC_ZaiKessanshoKabuYokoHyou.LevelColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKessanshoKabuYokoHyou.LevelColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Level() As Integer
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiKessanshoKabuYokoHyou.LevelColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanshoKabuYokoHyou' にある列 'Level' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKessanshoKabuYokoHyou.LevelColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsShihonkinNull() As Boolean
             Return Me.IsNull(Me.tableC_ZaiKessanshoKabuYokoHyou.ShihonkinColumn.ColumnName)
         End Function
@@ -1395,6 +1432,18 @@ Partial Public Class CZaiKessanshoKabuYokoHyouData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetLineItemNameNull()
             Me(Me.tableC_ZaiKessanshoKabuYokoHyou.LineItemNameColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsLevelNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKessanshoKabuYokoHyou.LevelColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetLevelNull()
+            Me(Me.tableC_ZaiKessanshoKabuYokoHyou.LevelColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

@@ -417,6 +417,10 @@ Public Class ZaiKsCSVKessanshoReaderResultData
         CsvFormatError = ColumnCountError
         DivZaimushoKbnTypeNotDefine = TypeError
         FoundUnusable = UnusableChar
+        Non = NoneError
+        NOERR = NoneError
+        FileUsableChr = UnusableChar
+        FAILED_USUABLE_CHR = UnusableChar
         TitleContain = TitleValueSet
         FileNotFound = FileNotExsist
     End Enum

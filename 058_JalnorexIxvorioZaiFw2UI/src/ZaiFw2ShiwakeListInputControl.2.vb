@@ -645,8 +645,9 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
     ''' <remarks></remarks>
     Private ReadOnly Property IsShowCalculator() As Boolean
         Get
-            ' This reflects only whether the calculator form is visible.
-            Return calculatorFrom.Visible
+            ' This reflects only whether the calculator form is visible; before Load has built it
+            ' (the grid can scroll during layout), none is shown.
+            Return calculatorFrom IsNot Nothing AndAlso calculatorFrom.Visible
         End Get
     End Property
 

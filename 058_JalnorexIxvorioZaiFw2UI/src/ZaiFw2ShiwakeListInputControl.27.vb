@@ -56,6 +56,13 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
         SmartStorageMode = 4
         BillOneMode = 5
         SmartSeikyuKanriMode = 6
+        ' 068 の画面が設定する名前: 口座連携(Zaim)、レシート、ファイル取込、スマートストレージ、BillOne(請求書事前取込)、請求管理
+        Gonzo = ZaimImportMode
+        PapaDetail = ReceiptImportMode
+        Import = BankFileImportMode
+        Shiwake = SmartStorageMode
+        Normal = BillOneMode
+        Invoice = SmartSeikyuKanriMode
     End Enum
 #End Region
 

@@ -703,7 +703,7 @@ Public Class frmZaiFtMappingAccountInput
         End Try
     End Sub
 
-    Private Sub furigana_ResultString(sender As Object, e As ResultStringEventArgs) Handles furigana.ResultString
+    Private Sub furigana_ResultString(sender As Object, e As GrapeCity.Win.ElTabelle.ResultStringEventArgs) Handles furigana.ResultString
         Try
             ' The IME reading replaces the typed text and is used as the guide's search string.
             dgdAccountMapping.ActiveCell.Text = String.Empty

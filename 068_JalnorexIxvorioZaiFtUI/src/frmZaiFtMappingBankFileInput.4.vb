@@ -14,18 +14,18 @@ Partial Public Class frmZaiFtMappingBankFileInput
             If Not uclBaseFunction.F6Enabled Then Exit Sub
 
             ' Adding is refused while the current row still fails the guide check.
-            If Not MyBase.ErrorCheckGuide(dgdKamokuMapping.ActiveMRowIndex) Then Exit Sub
+            If Not Me.ErrorCheckGuide(dgdKamokuMapping.ActiveMRowIndex) Then Exit Sub
 
             ' -1 means there is no empty row. An existing empty row is reused, so repeated presses
             ' never pile up blank rows.
             Dim AddIndex As Integer = GetEmptyRowIndex()
 
             If AddIndex <> -1 Then
-                dgdKamokuMapping.ActivePosition = MyBase.GetNextPosition(AddIndex)
+                dgdKamokuMapping.ActivePosition = Me.GetNextPosition(AddIndex)
             Else
                 AddEmptyMRow()
                 ' After appending, the new row is the last one, index MaxMRows - 1.
-                dgdKamokuMapping.ActivePosition = MyBase.GetNextPosition(dgdKamokuMapping.MaxMRows - 1)
+                dgdKamokuMapping.ActivePosition = Me.GetNextPosition(dgdKamokuMapping.MaxMRows - 1)
                 dgdKamokuMapping.Modified = True
             End If
         Catch ex As Exception
@@ -44,7 +44,7 @@ Partial Public Class frmZaiFtMappingBankFileInput
             '行挿入を行うタイミングでの行番号をとっておく
             CurrentRowIndex = dgdKamokuMapping.ActiveMRowIndex
 
-            If Not MyBase.ErrorCheckGuide(CurrentRowIndex) Then Exit Sub
+            If Not Me.ErrorCheckGuide(CurrentRowIndex) Then Exit Sub
 
             '再描画停止
             dgdKamokuMapping.Redraw = False

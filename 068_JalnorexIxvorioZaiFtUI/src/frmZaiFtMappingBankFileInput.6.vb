@@ -501,7 +501,7 @@ Partial Public Class frmZaiFtMappingBankFileInput
             tmpPos.Row <> tmpPosSumoryCredit.Row) AndAlso _
             (tmpPos.Column <> tmpPosRiyoStoreName.Column OrElse _
             tmpPos.Row <> tmpPosRiyoStoreName.Row) Then
-                MouseWheelScroll(sender, e.Delta)
+                UIUtil.MouseWheelScroll(sender, e.Delta)
             End If
 
         Catch ex As Exception

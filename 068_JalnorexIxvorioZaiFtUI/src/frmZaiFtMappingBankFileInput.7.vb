@@ -31,7 +31,7 @@ Partial Public Class frmZaiFtMappingBankFileInput
         guiResult = (New ZaiFwFintechUILogic).GetFintechInfo(UserContext)
 
         '戻り値チェック（銀行データ連携無しの場合は終了）
-        If ZaiFtUiUtil.CheckReturnCode(UserContext, ZaiFtUiUtil.CheckType.Bank, guiResult) = False Then
+        If ZaiFtUiUtil.CheckReturnCode(UserContext, ZaiFtUiUtil.CheckType.Bank, guiResult) Then
             ' The caller gets False and none of the screen setup below runs.
             Return False
         End If

@@ -949,7 +949,7 @@ Public Class frmZaiFtMappingBankInput
                                 Dim strEdit As String = Me.dgdKamokuMapping.ActiveCell.Text
                                 ' CRLF is normalised to LF before splitting, so each line break
                                 ' counts once.
-                                Dim strLine() As String = strEdit.Replace(ControlChars.CrLf, ControlChars.Lf).Split(ControlChars.Lf.ToCharArray)
+                                Dim strLine() As String = strEdit.Replace(ControlChars.CrLf, ControlChars.Lf).Split(ControlChars.Lf)
                                 Dim textEditor As GrapeCity.Win.ElTabelle.Editors.TextEditor = CType(dgdKamokuMapping.ActiveCell.Editor, GrapeCity.Win.ElTabelle.Editors.TextEditor)
                                 ' The cursor is moved back by the number of characters just added;
                                 ' for example, with 3 characters before, 4 after and the cursor at

@@ -134,7 +134,7 @@ Partial Public Class frmZaiFtSharedImport
         Else
             ' Rows are numbered in DenpyoDate order. no counts only rows actually added, so
             ' numbers stay consecutive even when some extensions find no entry.
-            For Each denpyoExtension In list.OrderBy(Of Integer)(Function(x) x.DenpyoDate)
+            For Each denpyoExtension In list.OrderBy(Function(x) x.DenpyoDate)
                 ' Matches on date, both sides' account, sub-account, department code, tax
                 ' rate, taxation and invoice classes, and amount. When several entries match,
                 ' only the first is used. Nothing stops one entry from matching more than one

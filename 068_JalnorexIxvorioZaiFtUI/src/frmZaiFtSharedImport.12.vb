@@ -553,7 +553,7 @@ Partial Public Class frmZaiFtSharedImport
 
             Dim isFintechInfoUpdate As Boolean = False
             ' This assumes FintechInfoData holds at least one row; only row 0 is used.
-            Dim fintechINfoModel As Ft.Data.ZaiFtSharedImportData.M_ZaiFintechInfoRow = sharedImportData.FintechInfoData.M_ZaiFintechInfo(0)
+            Dim fintechINfoModel As ZaiFintechInfoData.M_ZaiFintechInfoRow = sharedImportData.FintechInfoData.M_ZaiFintechInfo(0)
 
             ' Both settings are stored inverted: IsImageWindow from isImageImplant and
             ' IsSeirekiInput from IsWarekiInput.

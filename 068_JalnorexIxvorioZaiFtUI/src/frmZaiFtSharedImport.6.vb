@@ -254,7 +254,7 @@ Partial Public Class frmZaiFtSharedImport
                                         ' This runs after the class fields above are set, so it
                                         ' sees the new values. It takes True in the debit block
                                         ' and False in the credit block.
-                                        ZaiFtUiUtil.SetMappinfShohizeiData(Me.UserContext, True, Nothing, dataRow, uclShiwakeInput.InvoiceKeikasochiFrom, uclShiwakeInput.InvoiceKeikasochiTo, KazeiKbn, seikyuLists, uclShiwakeInput.SeikyuDataMaster)
+                                        ZaiFtUiUtil.SetMappinfShohizeiData(Me.UserContext, True, CType(Nothing, ZaiSharedImportMappingData.M_ZaiSharedImportMappingRow), dataRow, uclShiwakeInput.InvoiceKeikasochiFrom, uclShiwakeInput.InvoiceKeikasochiTo, KazeiKbn, seikyuLists, uclShiwakeInput.SeikyuDataMaster)
                                     End If
 
                                     If shohizeiKbnMode = ShohizeiKbnDefaultMode.KariKashi OrElse shohizeiKbnMode = ShohizeiKbnDefaultMode.KashikataOnly Then
@@ -266,7 +266,7 @@ Partial Public Class frmZaiFtSharedImport
                                         End If
                                         dataRow.KashiKazeiKbn = shohiSet.KashiKazeiKbn
                                         dataRow.KashiSeikyuKbn = shohiSet.KashiSeikyuKbn
-                                        ZaiFtUiUtil.SetMappinfShohizeiData(Me.UserContext, False, Nothing, dataRow, uclShiwakeInput.InvoiceKeikasochiFrom, uclShiwakeInput.InvoiceKeikasochiTo, KazeiKbn, seikyuLists, uclShiwakeInput.SeikyuDataMaster)
+                                        ZaiFtUiUtil.SetMappinfShohizeiData(Me.UserContext, False, CType(Nothing, ZaiSharedImportMappingData.M_ZaiSharedImportMappingRow), dataRow, uclShiwakeInput.InvoiceKeikasochiFrom, uclShiwakeInput.InvoiceKeikasochiTo, KazeiKbn, seikyuLists, uclShiwakeInput.SeikyuDataMaster)
                                     End If
 
 

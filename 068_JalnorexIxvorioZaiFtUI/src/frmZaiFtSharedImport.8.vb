@@ -35,7 +35,7 @@ Partial Public Class frmZaiFtSharedImport
 
                 '振分帳情報を請求Noでレコード群を抽出する
                 For Each rowOfAccountingDataList In shiwakeData.C_ZaiShiwakeListInputControlUse.
-                                                    Where(Of CZaiShiwakeListInputControlUseData.C_ZaiShiwakeListInputControlUseRow)(Function(r) r.SeikyuNo = accountingData.SeikyuNo).
+                                                    Where(Function(r) r.SeikyuNo = accountingData.SeikyuNo).
                                                     OrderBy(Of Integer)(Function(r) r.Narabijun)
 
 
@@ -52,7 +52,7 @@ Partial Public Class frmZaiFtSharedImport
                         ' debit and credit attributes below. A difference in any one of them, such
                         ' as the tax rate, keeps the rows apart.
                         For Each rowOfSeikyuKanriList In shiwakeData.C_ZaiShiwakeListInputControlUse.
-                                                            Where(Of CZaiShiwakeListInputControlUseData.C_ZaiShiwakeListInputControlUseRow)(Function(r) r.ZaiFtSharedImportResultAccountingSeikyuSakiCd = accountingData.SeikyuSakiCd).
+                                                            Where(Function(r) r.ZaiFtSharedImportResultAccountingSeikyuSakiCd = accountingData.SeikyuSakiCd).
                                                             OrderBy(Of Integer)(Function(r) r.Narabijun)
                             If rowOfAccountingDataList.Paymant = rowOfSeikyuKanriList.Paymant AndAlso
                                rowOfAccountingDataList.NKariKamokuNaibuID.Equals(rowOfSeikyuKanriList.KariKamokuNaibuID) AndAlso
@@ -94,7 +94,7 @@ Partial Public Class frmZaiFtSharedImport
 
                 ''' 【３】請求先コード一致後＋支払情報を見て請求管理明細で同じ仕訳を見つけマージし、振分帳から取り除く
                 For Each rowOfSeikyuKanriList In shiwakeData.C_ZaiShiwakeListInputControlUse.
-                                                    Where(Of CZaiShiwakeListInputControlUseData.C_ZaiShiwakeListInputControlUseRow)(Function(r) r.ZaiFtSharedImportResultAccountingSeikyuSakiCd = accountingData.SeikyuSakiCd).
+                                                    Where(Function(r) r.ZaiFtSharedImportResultAccountingSeikyuSakiCd = accountingData.SeikyuSakiCd).
                                                     OrderBy(Of Integer)(Function(r) r.Narabijun)
 
                     ' otherRow holds the last row for the same SeikyuNo that was not absorbed. Its
@@ -110,7 +110,7 @@ Partial Public Class frmZaiFtSharedImport
                     ' from the last row backwards. OrderBy reads all rows before yielding the
                     ' first one, so the removals inside this loop do not break it.
                     For Each rowOfAccountingDataList In shiwakeData.C_ZaiShiwakeListInputControlUse.
-                                                        Where(Of CZaiShiwakeListInputControlUseData.C_ZaiShiwakeListInputControlUseRow)(Function(r) r.SeikyuNo = accountingData.SeikyuNo).
+                                                        Where(Function(r) r.SeikyuNo = accountingData.SeikyuNo).
                                                         OrderByDescending(Of Integer)(Function(r) r.Narabijun)
                         '【３−２】請求管理明細の金額がプラスの場合
                         '金額が完全に同じの貸借反対の仕訳が見つかればそれらは消して残るのは相殺仕訳となる。

@@ -887,7 +887,7 @@ Public Class frmZaiFtSharedMappingJiKamoku
         If cboPayments.Visible Then
             ' The item matching the Payment value is preselected when exactly one item matches;
             ' otherwise the first item is.
-            Dim matchItems As GrapeCity.Win.Input.MatchedComboItemCollection = cboPayments.FindObject(Payment.Value, GrapeCity.Win.Input.TargetMember.Value)
+            Dim matchItems As GrapeCity.Win.Input.MatchedComboItemCollection = If(Payment Is Nothing, Nothing, cboPayments.FindObject(Payment.Value, GrapeCity.Win.Input.TargetMember.Value))
             If matchItems IsNot Nothing AndAlso matchItems.Count = 1 Then
                 cboPayments.SelectedItem = matchItems(0)
             Else

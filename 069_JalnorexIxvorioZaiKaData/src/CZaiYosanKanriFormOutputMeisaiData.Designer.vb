@@ -575,7 +575,7 @@ Partial Public Class CZaiYosanKanriFormOutputMeisaiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiYosanKanriFormOutputMeisaiRow(ByVal Tsukisu As Integer, ByVal HyoKbn As Integer, ByVal Renban As Integer, ByVal GyoKbn As Integer, ByVal KamokuName As String, ByVal KamokuCode As Integer, ByVal ZengetsuRuikei As Decimal, ByVal TogetsuHassei As Decimal, ByVal TogetsuRuikei As Decimal, ByVal UriageWariai As String, ByVal HitoriHeikinTogetsu As Decimal, ByVal HitoriHeikinRuikei As Decimal, ByVal NenkanYosan As Decimal, ByVal YosanZandaka As Decimal, ByVal YosanShokaritsu As Decimal, ByVal HeikinHasseiGaku As Decimal, ByVal HeikinYosanHaibunGaku As Decimal, ByVal HeikinYosanSagaku As Decimal, ByVal YosanKoseihi As String, ByVal TogetsuYosan As Decimal, ByVal TogetstuYosanSagaku As Decimal, ByVal TogetsuYosanShokaritsu As Decimal, ByVal TogetsuGensho As String) As C_ZaiYosanKanriFormOutputMeisaiRow
+        Public Overloads Function AddC_ZaiYosanKanriFormOutputMeisaiRow(ByVal Tsukisu As Integer, ByVal HyoKbn As Integer, ByVal Renban As Integer, ByVal GyoKbn As Integer, ByVal KamokuName As String, ByVal KamokuCode As Integer, ByVal ZengetsuRuikei As Decimal, ByVal TogetsuHassei As Decimal, ByVal TogetsuRuikei As Decimal, ByVal UriageWariai As Decimal, ByVal HitoriHeikinTogetsu As Decimal, ByVal HitoriHeikinRuikei As Decimal, ByVal NenkanYosan As Decimal, ByVal YosanZandaka As Decimal, ByVal YosanShokaritsu As Decimal, ByVal HeikinHasseiGaku As Decimal, ByVal HeikinYosanHaibunGaku As Decimal, ByVal HeikinYosanSagaku As Decimal, ByVal YosanKoseihi As Decimal, ByVal TogetsuYosan As Decimal, ByVal TogetstuYosanSagaku As Decimal, ByVal TogetsuYosanShokaritsu As Decimal, ByVal TogetsuGensho As Decimal) As C_ZaiYosanKanriFormOutputMeisaiRow
             Dim rowC_ZaiYosanKanriFormOutputMeisaiRow As C_ZaiYosanKanriFormOutputMeisaiRow = CType(Me.NewRow,C_ZaiYosanKanriFormOutputMeisaiRow)
             Dim columnValuesArray() As Object = New Object() {Tsukisu, HyoKbn, Renban, GyoKbn, KamokuName, KamokuCode, ZengetsuRuikei, TogetsuHassei, TogetsuRuikei, UriageWariai, HitoriHeikinTogetsu, HitoriHeikinRuikei, NenkanYosan, YosanZandaka, YosanShokaritsu, HeikinHasseiGaku, HeikinYosanHaibunGaku, HeikinYosanSagaku, YosanKoseihi, TogetsuYosan, TogetstuYosanSagaku, TogetsuYosanShokaritsu, TogetsuGensho}
             rowC_ZaiYosanKanriFormOutputMeisaiRow.ItemArray = columnValuesArray
@@ -646,7 +646,7 @@ Partial Public Class CZaiYosanKanriFormOutputMeisaiData
             MyBase.Columns.Add(Me.columnTogetsuHassei)
             Me.columnTogetsuRuikei = New Global.System.Data.DataColumn("TogetsuRuikei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTogetsuRuikei)
-            Me.columnUriageWariai = New Global.System.Data.DataColumn("UriageWariai", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUriageWariai = New Global.System.Data.DataColumn("UriageWariai", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUriageWariai)
             Me.columnHitoriHeikinTogetsu = New Global.System.Data.DataColumn("HitoriHeikinTogetsu", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHitoriHeikinTogetsu)
@@ -664,7 +664,7 @@ Partial Public Class CZaiYosanKanriFormOutputMeisaiData
             MyBase.Columns.Add(Me.columnHeikinYosanHaibunGaku)
             Me.columnHeikinYosanSagaku = New Global.System.Data.DataColumn("HeikinYosanSagaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHeikinYosanSagaku)
-            Me.columnYosanKoseihi = New Global.System.Data.DataColumn("YosanKoseihi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnYosanKoseihi = New Global.System.Data.DataColumn("YosanKoseihi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnYosanKoseihi)
             Me.columnTogetsuYosan = New Global.System.Data.DataColumn("TogetsuYosan", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTogetsuYosan)
@@ -672,7 +672,7 @@ Partial Public Class CZaiYosanKanriFormOutputMeisaiData
             MyBase.Columns.Add(Me.columnTogetstuYosanSagaku)
             Me.columnTogetsuYosanShokaritsu = New Global.System.Data.DataColumn("TogetsuYosanShokaritsu", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTogetsuYosanShokaritsu)
-            Me.columnTogetsuGensho = New Global.System.Data.DataColumn("TogetsuGensho", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTogetsuGensho = New Global.System.Data.DataColumn("TogetsuGensho", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTogetsuGensho)
         End Sub
         
@@ -1041,10 +1041,10 @@ Partial Public Class CZaiYosanKanriFormOutputMeisaiData
             End Set
         End Property
         
-        Public Property UriageWariai() As String
+        Public Property UriageWariai() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiYosanKanriFormOutputMeisai.UriageWariaiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiYosanKanriFormOutputMeisai.UriageWariaiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiYosanKanriFormOutputMeisai' にある列 'UriageWariai' の値は DBNull です。", e)
                 End Try
@@ -1257,10 +1257,10 @@ Partial Public Class CZaiYosanKanriFormOutputMeisaiData
             End Set
         End Property
         
-        Public Property YosanKoseihi() As String
+        Public Property YosanKoseihi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiYosanKanriFormOutputMeisai.YosanKoseihiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiYosanKanriFormOutputMeisai.YosanKoseihiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiYosanKanriFormOutputMeisai' にある列 'YosanKoseihi' の値は DBNull です。", e)
                 End Try
@@ -1353,10 +1353,10 @@ Partial Public Class CZaiYosanKanriFormOutputMeisaiData
             End Set
         End Property
         
-        Public Property TogetsuGensho() As String
+        Public Property TogetsuGensho() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiYosanKanriFormOutputMeisai.TogetsuGenshoColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiYosanKanriFormOutputMeisai.TogetsuGenshoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiYosanKanriFormOutputMeisai' にある列 'TogetsuGensho' の値は DBNull です。", e)
                 End Try

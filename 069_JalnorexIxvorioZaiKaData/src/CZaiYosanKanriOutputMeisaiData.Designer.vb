@@ -555,7 +555,7 @@ Partial Public Class CZaiYosanKanriOutputMeisaiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiYosanKanriOutputMeisaiRow(ByVal Tsukisu As Integer, ByVal YosanKanriKbn As String, ByVal Renban As Integer, ByVal Kakko1 As String, ByVal Kakko2 As String, ByVal KamokuName As String, ByVal ZengetsuRuikei As Decimal, ByVal TogetsuHassei As Decimal, ByVal TogetsuRuikei As Decimal, ByVal UriageWariai As String, ByVal HeikinHasseiGaku As Decimal, ByVal HitoriHeikinTogetsu As Decimal, ByVal HitoriHeikinRuikei As Decimal, ByVal TogetsuYosan As Decimal, ByVal TogetsuShokaritsu As Decimal, ByVal RuikeiYosan As Decimal, ByVal RuikeiShokaritsu As Decimal, ByVal NenkanYosan As Decimal, ByVal NenkanShokaritsu As Decimal, ByVal KasenKbn As String, ByVal AmikakeKbn As String) As C_ZaiYosanKanriOutputMeisaiRow
+        Public Overloads Function AddC_ZaiYosanKanriOutputMeisaiRow(ByVal Tsukisu As Integer, ByVal YosanKanriKbn As String, ByVal Renban As Integer, ByVal Kakko1 As String, ByVal Kakko2 As String, ByVal KamokuName As String, ByVal ZengetsuRuikei As Decimal, ByVal TogetsuHassei As Decimal, ByVal TogetsuRuikei As Decimal, ByVal UriageWariai As Decimal, ByVal HeikinHasseiGaku As Decimal, ByVal HitoriHeikinTogetsu As Decimal, ByVal HitoriHeikinRuikei As Decimal, ByVal TogetsuYosan As Decimal, ByVal TogetsuShokaritsu As Decimal, ByVal RuikeiYosan As Decimal, ByVal RuikeiShokaritsu As Decimal, ByVal NenkanYosan As Decimal, ByVal NenkanShokaritsu As Decimal, ByVal KasenKbn As String, ByVal AmikakeKbn As String) As C_ZaiYosanKanriOutputMeisaiRow
             Dim rowC_ZaiYosanKanriOutputMeisaiRow As C_ZaiYosanKanriOutputMeisaiRow = CType(Me.NewRow,C_ZaiYosanKanriOutputMeisaiRow)
             Dim columnValuesArray() As Object = New Object() {Tsukisu, YosanKanriKbn, Renban, Kakko1, Kakko2, KamokuName, ZengetsuRuikei, TogetsuHassei, TogetsuRuikei, UriageWariai, HeikinHasseiGaku, HitoriHeikinTogetsu, HitoriHeikinRuikei, TogetsuYosan, TogetsuShokaritsu, RuikeiYosan, RuikeiShokaritsu, NenkanYosan, NenkanShokaritsu, KasenKbn, AmikakeKbn}
             rowC_ZaiYosanKanriOutputMeisaiRow.ItemArray = columnValuesArray
@@ -624,7 +624,7 @@ Partial Public Class CZaiYosanKanriOutputMeisaiData
             MyBase.Columns.Add(Me.columnTogetsuHassei)
             Me.columnTogetsuRuikei = New Global.System.Data.DataColumn("TogetsuRuikei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTogetsuRuikei)
-            Me.columnUriageWariai = New Global.System.Data.DataColumn("UriageWariai", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUriageWariai = New Global.System.Data.DataColumn("UriageWariai", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUriageWariai)
             Me.columnHeikinHasseiGaku = New Global.System.Data.DataColumn("HeikinHasseiGaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHeikinHasseiGaku)
@@ -1015,10 +1015,10 @@ Partial Public Class CZaiYosanKanriOutputMeisaiData
             End Set
         End Property
         
-        Public Property UriageWariai() As String
+        Public Property UriageWariai() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiYosanKanriOutputMeisai.UriageWariaiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiYosanKanriOutputMeisai.UriageWariaiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiYosanKanriOutputMeisai' にある列 'UriageWariai' の値は DBNull です。", e)
                 End Try

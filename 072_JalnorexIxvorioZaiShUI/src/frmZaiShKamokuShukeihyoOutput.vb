@@ -298,8 +298,8 @@ Public Class frmZaiShKamokuShukeihyoOutput
             Dim nums As Integer = 0
             ' Print counts for the first and second report rows. Each count is how many copies of
             ' that report are queued.
-            Dim nums1 As Integer = get_ReportListSheet(0, ColumnShurui.Print)
-            Dim nums2 As Integer = get_ReportListSheet(1, ColumnShurui.Print)
+            Dim nums1 As Integer = ReportListSheet(0, ColumnShurui.Print)
+            Dim nums2 As Integer = ReportListSheet(1, ColumnShurui.Print)
             ' These flags say whether each report has data to print. Index 0 is the account
             ' summary and index 1 is the tax-rate summary.
             OutputFlg1 = crdata.OutputDataFlg(0)

@@ -158,7 +158,7 @@ Public Class frmZaiShKeisanOutput
             Dim shiireMeisaiName As String = drList(0).Item("ClassName1").ToString()
             Dim sheetName As String
             For i As Integer = 0 To ReportListSheet.MaxRows - 1
-                sheetName = ReportListSheet(0, i).Text
+                sheetName = ReportListSheet.Item(0, i).Text
                 Dim Busu As Integer
                 ' Only the purchase-detail sheet depends on settings. It defaults to one copy when
                 ' KazeiKbn equals HonsokuKazei and ShirekojoAnbunKbn is set, and to zero

@@ -21,7 +21,7 @@ Public Class ZaiKbLocalBenchmarkOutputEdit
         Dim saveFlag As Boolean = False
         Dim outputpath As String = filePath
 
-        Dim excelData As New Jalnorex.Ixvorio.Zai.Fw.Report.TinyExcelCreator2007()
+        Dim excelData As New Jalnorex.Ixvorio.Evrilix.Fw.Report.TinyExcelCreator2007()
         Try
 
             'クラウドのフォルダを判定

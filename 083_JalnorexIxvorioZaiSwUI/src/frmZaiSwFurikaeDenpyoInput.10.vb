@@ -72,7 +72,7 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
             ' below runs.
             If Me.CurrentImplantGuide Is Me.RensoTekiyoGuide Then
                 If Me.uclTekiyo.KamokuNaibuID_Shitei = -1 Then
-                    Dim selectData As FuseishuZaiShiwakeRensoTekiyoData.M_ZaiRensoTekiyoRow = Nothing
+                    Dim selectData As ZaiTekiyoRensoData.M_ZaiTekiyoRensoRow = Nothing
                     ' KariKashiClick chooses the side to fill. The debit side is never filled
                     ' when the input type is FukugoKashi, and the credit side is never filled
                     ' when it is FukugoKari. The code must convert to Integer; otherwise the
@@ -194,7 +194,7 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
 
                 End If
             ElseIf Me.CurrentImplantGuide Is Me.KeyTekiyoGuide Then
-                Dim selectData As FuseishuZaiShiwakeKeyTekiyoData.M_ZaiKeyTekiyoRow =
+                Dim selectData As ZaiTekiyoKeyMeisaiData.M_ZaiTekiyoKeyMeisaiRow =
                     Me.KeyTekiyoGuide.GetSelectRow_Meisai(CType(selectCode, Integer))
 
                 If selectData IsNot Nothing AndAlso
@@ -296,7 +296,7 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
                 End If
 
             ElseIf Me.CurrentImplantGuide Is Me.CodeTekiyoGuide Then
-                Dim selectData As FuseishuZaiShiwakeCodeTekiyoData.M_ZaiCodeTekiyoRow =
+                Dim selectData As ZaiTekiyoCodeData.M_ZaiTekiyoCodeRow =
                    Me.CodeTekiyoGuide.GetSelectRow(selectCode.ToString)
 
                 If selectData IsNot Nothing AndAlso

@@ -492,11 +492,11 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
             ' 月が領収書ではない AndAlso
             ' 月が見積計上ではない場合、下記が実行
             If Me(i) _
-                AndAlso GetGetsujiButtonDecisionState(i) <> ZaiFwGetsujiSelector.TsukiState.TsukiKakutei _
-                AndAlso GetGetsujiButtonDecisionState(i) <> ZaiFwGetsujiSelector.TsukiState.TsukiKomokuKoteiKakutei _
-                AndAlso GetGetsujiButtonDecisionState(i) <> ZaiFwGetsujiSelector.TsukiState.TsukiTeshiwake _
-                AndAlso GetGetsujiButtonDecisionState(i) <> ZaiFwGetsujiSelector.TsukiState.TsukiRyoshusho _
-                AndAlso GetGetsujiButtonDecisionState(i) <> ZaiFwGetsujiSelector.TsukiState.TsukiMitsumori _
+                AndAlso GetsujiButtonDecisionState(i) <> ZaiFwGetsujiSelector.TsukiState.TsukiKakutei _
+                AndAlso GetsujiButtonDecisionState(i) <> ZaiFwGetsujiSelector.TsukiState.TsukiKomokuKoteiKakutei _
+                AndAlso GetsujiButtonDecisionState(i) <> ZaiFwGetsujiSelector.TsukiState.TsukiTeshiwake _
+                AndAlso GetsujiButtonDecisionState(i) <> ZaiFwGetsujiSelector.TsukiState.TsukiRyoshusho _
+                AndAlso GetsujiButtonDecisionState(i) <> ZaiFwGetsujiSelector.TsukiState.TsukiMitsumori _
                 Then
 
                 result = True

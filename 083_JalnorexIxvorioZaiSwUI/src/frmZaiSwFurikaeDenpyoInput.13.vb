@@ -415,7 +415,7 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
 
         ' The holder must be a ZaiSwZaimu2InputHolder; any other type makes CType throw
         ' InvalidCastException.
-        Dim _dataHolder As ZaiSwZaimu2InputHolder = CType(MyBase.DataHolder.DataHolder, ZaiSwZaimu2InputHolder)
+        Dim _dataHolder As ZaiSwZaimu2InputHolder = CType(CType(MyBase.DataHolder, ZaiFwShiwakeInputBaseDataHolder).DataHolder, ZaiSwZaimu2InputHolder)
 
         'データホルダから値を取得する
         Me.ShiwakeInterfaceData = _dataHolder.ShiwakeInterfaceData
@@ -572,7 +572,7 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
             ' This Exit Function is the only path that returns False. It is taken only when the
             ' date fails IsKakuteiGappi, the row is not deleted, no other user holds the date, and
             ' GetChangeUnFixLock returns False.
-            If Not Me.GetChangeUnFixLock(ZaiFw6CoFwKakuteiGetsuData.ZaiFw6TableNames.CommonTable) Then Exit Function
+            If Not Me.GetChangeUnFixLock(0) Then Exit Function
         End If
 
 ' This label is reached both by GoTo and by falling through, so a row whose date passes

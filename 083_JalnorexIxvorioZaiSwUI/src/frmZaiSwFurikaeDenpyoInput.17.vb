@@ -113,7 +113,7 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
 
         ' This is Nothing for a new entry. The compound branches below use it to choose
         ' between defaults and the existing values.
-        Dim rowCompare As ZaiShiwakeDenpyoData.M_ZaiShiwakeDenpyoRow = Me.CurrentShiwakeRow
+        Dim rowCompare As CZaiTannitsuInfoData.C_ZaiTannitsuInfoRow = Me.CurrentShiwakeRow
         '複合仕訳の場合は、借方か貸方の片方の仕訳を更新すれば仕訳総数が
         'ひとつの場合と同じデータで更新可能
         '（相手の科目なしで更新する）

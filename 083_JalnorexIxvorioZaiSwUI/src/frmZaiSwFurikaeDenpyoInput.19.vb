@@ -470,7 +470,7 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
 
             If numberingexecuteFlg Then
 
-                ret = New ZaiSwShiwakeInputLogicGW _
+                ret = New ZaiSwShiwakeInputLogicGW() _
                  .GetDenpyoNumbering(UserContext _
                                    , CInt(KiKbn), tsuki, ShiwakeInterfaceData _
                                    , denpyoNumSaibanKbn)

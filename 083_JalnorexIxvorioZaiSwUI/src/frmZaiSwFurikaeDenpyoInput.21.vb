@@ -433,7 +433,7 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
                     If rowIndex < outputData.C_ZaiFurikaeInfo.Count AndAlso ShiwakeInputBaseDataHolder.ShiwakeColor = "0" Then
                         '基準色評価
                         Dim seikyuKbnResultCollection As ReadOnlyCollection(Of ZaiFwSeikyuKbnData) = seikyuKbnLogicGW.GetSeikyuKbn(Me.UserContext, denpyoDateNengappi, BasicInfoData.M_ZaiBasicInfo(0).UseKeikasochiOutSide, BasicInfoData.M_ZaiBasicInfo(0).UseKeikasochiKimatsu)
-                        Dim seikyuKbn As ZaiFwSeikyuKbnData = seikyuKbnResultCollection.FirstOrDefault(Function(c) c.TorihikiKbn = seikyuKbn12)
+                        Dim seikyuKbn As ZaiFwSeikyuKbnData = seikyuKbnResultCollection.FirstOrDefault(Function(c) c.SeikyuKbn = outputData.C_ZaiFurikaeInfo(rowIndex).NKariSeikyuKbn.ToString())
                         Dim cellBackColor As Color = deleteKarikataBackColor
 
                         If seikyuKbn IsNot Nothing Then
@@ -448,7 +448,7 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
 
                         dgdDenpyoList(rowIndex, "Key12").BackColor = cellBackColor
 
-                        seikyuKbn = seikyuKbnResultCollection.FirstOrDefault(Function(c) c.TorihikiKbn = seikyuKbn22)
+                        seikyuKbn = seikyuKbnResultCollection.FirstOrDefault(Function(c) c.SeikyuKbn = outputData.C_ZaiFurikaeInfo(rowIndex).NKashiSeikyuKbn.ToString())
                         cellBackColor = deleteKashikataBackColor
 
                         If seikyuKbn IsNot Nothing Then

@@ -26,7 +26,6 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
 
 #Region "プロパティ_全般"
 
-    Private WithEvents FurikaeData As CZaiFurikaeInfoData
 
 #End Region
 

@@ -351,7 +351,7 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
         lblTekiyoDisp.Visible = False
 
         'ユーザー幅に拡張する
-        SizeChangeController.FormExpansion(lblTekiyoDisp, Me.UserContext)
+        SizeChangeController.FormExpansion(lblTekiyoDisp, Me.UserContext, Me.ShiwakeInputBaseDataHolder.FormExpansionType)
 
     End Sub
 

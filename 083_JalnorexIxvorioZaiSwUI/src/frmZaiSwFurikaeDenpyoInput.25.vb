@@ -13,10 +13,6 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
 
 #Region "メンバ"
 
-    ''' <summary>付替伝票キー用のビュー</summary>
-    ''' <value></value>
-    ''' <remarks></remarks>
-    Private WithEvents FurikaeKeyView As DataView
 
 
 #End Region

@@ -58,7 +58,7 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
             End If
         Else
             Dim zaiFurikaeRows() As CZaiFurikaeInfoData.C_ZaiFurikaeInfoRow
-            If zaiFurikaeRow.TanitsuFukugoKbn = ZaiFwEnum.TanitsuFukugo.Tanitsu OrElse
+            If zaiFurikaeRow.TanitsuFukugoKbn = Fw.ZaiFwEnum.TanitsuFukugo.Tanitsu OrElse
                (InputType = TorihikiType.FukugoKari AndAlso
                 zaiFurikaeRow.IsKashiTanitsuUIKanriIDNull) OrElse
                (InputType = TorihikiType.FukugoKashi AndAlso
@@ -86,11 +86,11 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
                     ' run.
                     If lastIndex + 1 < zaiFurikaeRows.Length Then
                         If zaiFurikaeRows(lastIndex + 1).TanitsuFukugoKbn =
-                           ZaiFwEnum.TanitsuFukugo.TanitsuOmote Then
+                           Fw.ZaiFwEnum.TanitsuFukugo.TanitsuOmote Then
                             roCRow = zaiFurikaeRows(lastIndex + 1)
                         End If
                     End If
-                    If tmpRow.TanitsuFukugoKbn = ZaiFwEnum.TanitsuFukugo.TanitsuOmote Then
+                    If tmpRow.TanitsuFukugoKbn = Fw.ZaiFwEnum.TanitsuFukugo.TanitsuOmote Then
                         If roCRow IsNot Nothing Then
                             If InputType = TorihikiType.FukugoKari Then
                                 tmpRow.NKariTanitsuUIKanriID = roCRow.NKariTanitsuUIKanriID

@@ -295,7 +295,7 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
     ''' <summary>すでにロックしているIDの同一ユーザーがいるかどうかを判定する</summary>
     ''' <returns>判定結果</returns>
     ''' <remarks>日付から算出して判断する</remarks>
-    Private Function GetUseOtherUserFlg(Optional ByVal tsukisu As Integer = -1) As Boolean
+    Private Overloads Function GetUseOtherUserFlg(Optional ByVal tsukisu As Integer = -1) As Boolean
 
         '6.12.0対応
         '選択されている日付に<100の伝票があるか判断 Option6の場合は日付は毎回見て処理を行う
@@ -416,7 +416,7 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
                 ' For a new row the basic-info setting decides whether the tax field stays
                 ' editable; for an existing row its own IsZeigakuDenpyoOmit flag decides.
                 If CurrentShiwakeRow Is Nothing Then
-                    If GetZaiBasicInfo(ShiwakeData.M_ZaiBasicInfo).ZeinukiOmitZeiShiwakeKbn Then
+                    If BasicInfoData.M_ZaiBasicInfo(0).ZeinukiOmitZeiShiwakeKbn Then
                         zeirituOmitHanntei = True
                     End If
                 ElseIf CurrentShiwakeRow.IsZeigakuDenpyoOmit Then
@@ -546,7 +546,7 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
 
         'スキップで入った場合を考慮してここで再設定
         ' クリア処理の場合、背景色を変える必要もないので中断
-        Dim setColor As Color = ShiwakeInputBaseDataHolder.Settei(DataHolder.GetInputSettei(target)).SkipColor
+        Dim setColor As Color = GetSkipColor(GetInputSettei(target))
 
         If seikyukbnData IsNot Nothing Then
             ' The control-class colours apply only when ShiwakeColor is "0"; other classes and a

@@ -758,7 +758,7 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
     Private Sub GetsujiSelector1_MouseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles GetsujiSelector1.MouseUp
         Try
             ' 最終更新
-            If Me.beforeKiKbn = ZaiFwConst.KiKbn.Kessan AndAlso Me.KiKbnEx = ZaiFwConst.KiKbn.Kaikei Then
+            If Me.beforeKiKbn = Fw.Data.ZaiFwConst.KiKbn.Kessan AndAlso Me.KiKbnEx = Fw.Data.ZaiFwConst.KiKbn.Kaikei Then
                 Me.WriteDB(False)
             End If
 

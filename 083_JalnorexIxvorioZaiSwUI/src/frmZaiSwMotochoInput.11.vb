@@ -105,7 +105,7 @@ Partial Public Class frmZaiSwMotochoInput
                 rowMoto.Tsukisuu = rowTan.Tsukisu
                 rowMoto.MotoYY = DateUtil.ToJapaneseEra(rowTan.DenpyoDate).Year
                 rowMoto.MotoMMDD = Framework.Library.Strings.Right(Space(1) & Month(rowTan.DenpyoDate).ToString(), 2) & "." _
-                    & Framework.Library.Strings.Right(Space(1) & Day(rowTan.DenpyoDate).ToString(), 2)
+                    & Framework.Library.Strings.Right(Space(1) & DateAndTime.Day(rowTan.DenpyoDate).ToString(), 2)
                 rowMoto.JiKamokuNaibuID = kamokuRow.KamokuNaibuID
                 rowMoto.JiKamokuCodeChar = kamokuRow.KamokuCodeChar
                 rowMoto.JiKariKashiFlg = "0"

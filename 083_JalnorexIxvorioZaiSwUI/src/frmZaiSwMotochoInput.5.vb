@@ -47,7 +47,7 @@ Partial Public Class frmZaiSwMotochoInput
 
             CheckShiwakeListAndInputArea()
 
-            TsukisuData = TsukisuCalcGW.GetTsukiInfoDBLess(UserContext, JigyoNendoKbn,
+            TsukisuData = TsukisuCalcGW.GetTsukiInfoDBLess(UserContext, 1,
                                                       ShiwakeInputStartMonth)
 
             Dim columnNameFormat As String
@@ -427,7 +427,7 @@ Partial Public Class frmZaiSwMotochoInput
             SetSheetRedraw(False)
             'フィルター表示を初期化
             For Each zaim In CZaiMotochoResultData.C_ZaiMotochoResult.
-                                     Where(Function(w) w.IsFilterEditNull = False AndAlso w.IsFilterEdit = True)
+                                     Where(Function(w) w.IsIsFilterEditNull = False AndAlso w.IsFilterEdit = True)
                 zaim.IsFilterEdit = False
             Next
 

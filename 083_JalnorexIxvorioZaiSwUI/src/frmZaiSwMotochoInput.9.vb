@@ -273,7 +273,7 @@ RETRY:
                     ' that row out, nothing moves.
                     For rowIndex = 0 To ShiwakeDataView.Count - 1
                         If ShiwakeDataView.Item(rowIndex).Row Is row Then
-                            MyBase.SetMotochoPosition(rowIndex)
+                            Me.SetMotochoPosition(rowIndex)
                             Exit For
                         End If
                     Next

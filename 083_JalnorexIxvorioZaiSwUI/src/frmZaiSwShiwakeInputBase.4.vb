@@ -233,16 +233,16 @@ Partial Public Class frmZaiSwShiwakeInputBase
             ' Shortcut labels and numbered focus jumps exist only with the VerR07 option
             ' licence. Load also hides the jisho number label without it.
             If e.Control AndAlso Me.IsOptionLicence("VerR07") Then
-                If Not MyBase.isShortCutLabelShow Then
+                If Not Me.isShortCutLabelShow Then
                     ShowShortcatLabel(True)
                 End If
-                If MyBase.ctrlKeyDownTime = Date.MinValue Then
-                    MyBase.ctrlKeyDownTime = Now
+                If Me.ctrlKeyDownTime = Date.MinValue Then
+                    Me.ctrlKeyDownTime = Now
                 ElseIf Not lblCtrl.Visible Then
                     ' Ctrl must stay down for more than two seconds, counted from the first
                     ' Ctrl KeyDown, before the shortcut guide label appears. The count starts
                     ' over whenever ctrlKeyDownTime is back at Date.MinValue.
-                    If DateDiff(DateInterval.Second, MyBase.ctrlKeyDownTime, Now) > 2 Then
+                    If DateDiff(DateInterval.Second, Me.ctrlKeyDownTime, Now) > 2 Then
                         If IsUseShortcutGuide() Then
                             ' The label is centred across the panel at a fixed height of 80.
                             ' For example, a panel 800 wide and a label 200 wide give X = 300.

@@ -392,7 +392,7 @@ Partial Public Class frmZaiSwShiwakeInputBase
         ''2021/09 消費税率一本化対応 end
 
         ''2021/09 消費税率一本化対応 start 共通化
-        Dim shohizeiSetting As ShohizeiSetting = ShohizeiSetting.GetShohizeiSetting(targetDate)
+        Dim shohizeiSetting As ZaiShohizeiSetting.ShohizeiInfo = Me.ShohizeiSetting.GetShohizeiSetting(targetDate)
         ' Consumption tax counts as in use unless the setting for the chosen date is tax-exempt.
         ' The answer can therefore change with the date, for example with the selector's end
         ' month.

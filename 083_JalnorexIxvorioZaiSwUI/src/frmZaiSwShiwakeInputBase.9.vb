@@ -211,9 +211,6 @@ Partial Public Class frmZaiSwShiwakeInputBase
                      AdditionalInfoType.ReceiptBooks
                     result.IsEvidenceImage = True
                     Exit Select
-                ' Visual Basic has no fall-through, so this empty Case leaves IsEvidenceImage
-                ' False.
-                Case AdditionalInfoType.SeikyuKanriMeisai
                 Case AdditionalInfoType.SmartSeikyuKanri
                     '請求管理の場合、新規はリソースキー欄はスペースが設定されている
                     If tZaiShiwakeDenpyoExtension.ImageKey.Trim() = String.Empty OrElse tZaiShiwakeDenpyoExtension.ImageKey.Trim() = StrDup(5, "_") Then

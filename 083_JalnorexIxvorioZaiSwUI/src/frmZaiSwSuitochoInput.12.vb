@@ -323,8 +323,8 @@ Partial Public Class frmZaiSwSuitochoInput
         Me.KamokuGuide.DispDataFilter = ZaiFwSwKamokuGuideData.DispFilterKbn.All
 
         ' フォーマット処理
-        MyBase.ClearErrorInputArea(True)
-        MyBase.ClearShohizeiTabStopKbn()
+        Me.ClearErrorInputArea(True)
+        Me.ClearShohizeiTabStopKbn()
 
         ' チェック用エラー設定
         If rowChoboInfo.DeleteKbn Then

@@ -274,7 +274,7 @@ Partial Public Class frmZaiSwSuitochoInput
     ''' <remarks>
     ''' </remarks>
     ''' --------------------------------------------------------------------------------
-    Private Function GetUseOtherUserFlg(Optional ByVal tsukisu As Integer = -1) As Boolean
+    Private Overloads Function GetUseOtherUserFlg(Optional ByVal tsukisu As Integer = -1) As Boolean
 
         '通常呼び出し
         If tsukisu = -1 Then

@@ -535,13 +535,13 @@ Partial Public Class frmZaiSwTekiyoInput
             ' was changed. A type outside the three cases leaves updateMaster at its default
             ' value and UpdatetekiyoType unchanged.
             Select Case TekiyoInputResultData.TagetTekiyo
-                Case TekiyoGuideKbn.Renso
+                Case TekiyoKbn.Renso
                     UpdatetekiyoType = (frmZaiSwTekiyoInput.TekiyoKbn.Renso)
                     updateMaster = ZaiFwConst.UpdateMaster.ZAI_SW_TEKIYO_RENSO
-                Case TekiyoGuideKbn.Key
+                Case TekiyoKbn.Key
                     UpdatetekiyoType = (frmZaiSwTekiyoInput.TekiyoKbn.Key)
                     updateMaster = ZaiFwConst.UpdateMaster.ZAI_SW_TEKIYO_KEY
-                Case TekiyoGuideKbn.Code
+                Case TekiyoKbn.Code
                     UpdatetekiyoType = (frmZaiSwTekiyoInput.TekiyoKbn.Code)
                     updateMaster = ZaiFwConst.UpdateMaster.ZAI_SW_TEKIYO_CODE
             End Select

@@ -313,7 +313,7 @@ Partial Public Class frmZaiSwVerify
 
         End If
         '請求区分が存在したか
-        If seikyuKbnData.FirstOrDefault(Function(y) ZaiFwLogicUtil.ConvSeikyuKbnCodeToID(y.SeikyuKbn).Equals(code)) Is Nothing Then
+        If seikyuKbnData.FirstOrDefault(Function(y) y.Code.ToString().Equals(code)) Is Nothing Then
             '存在しなかった場合
             If isKarikata Then
                 txtKariSeikyuKbn.SetError()

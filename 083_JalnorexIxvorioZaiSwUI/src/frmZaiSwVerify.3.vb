@@ -21,7 +21,7 @@ Partial Public Class frmZaiSwVerify : Inherits Jalnorex.Ixvorio.Zai.Fw.UI.frmZai
     ''' テキスト日本語変換補助クラス
     ''' </summary>
     ''' <remarks></remarks>
-    Private WithEvents Furigana As GrapeCity.Win.Input.Ime
+    Private WithEvents Furigana As New GrapeCity.Win.Input.Ime
 
 #End Region
 
@@ -225,7 +225,7 @@ Partial Public Class frmZaiSwVerify : Inherits Jalnorex.Ixvorio.Zai.Fw.UI.frmZai
 
 #Region "フォームロード・クローズ"
 
-    Private Sub frmZaiSwVerify_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmZaiSwVerify_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
             Dim bs As New ServiceGateway.ZaiSwVerifyBusinessLogicGW
@@ -425,7 +425,7 @@ Partial Public Class frmZaiSwVerify : Inherits Jalnorex.Ixvorio.Zai.Fw.UI.frmZai
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub frmZaiSwVerify_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub frmZaiSwVerify_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         ' Stays 0 when calcTsuki is 99, and 0 is passed to SetData unchanged. For example,
         ' calcTsuki = 3 with calsTsukiToki = True gives 3, and with calsTsukiToki = False it gives
         ' KessanTsuki.
@@ -661,7 +661,7 @@ Partial Public Class frmZaiSwVerify : Inherits Jalnorex.Ixvorio.Zai.Fw.UI.frmZai
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub frmZaiSwVerify_Closed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub frmZaiSwVerify_Closed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
         ' Any exception stops the remaining releases and is swallowed, so closing still completes.
         Try

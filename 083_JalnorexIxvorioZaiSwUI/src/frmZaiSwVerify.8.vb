@@ -504,7 +504,7 @@ KAMOKU_CHANGED_END:
             If IsOKClose Then
                 Dim data As ZaiInvoiceTokureiInfoData.M_ZaiInvoiceTokureiInfoRow
 
-                data = tokureiData.M_ZaiInvoiceTokureiInfo.FirstOrDefault(Function(row) row.TokureiNo = SelectData)
+                data = tokureiData.M_ZaiInvoiceTokureiInfo.FirstOrDefault(Function(row) row.TokureiNo = CStr(SelectData.Tables(0).Rows(0)("Code")).Substring(1))
 
                 If data IsNot Nothing Then
 

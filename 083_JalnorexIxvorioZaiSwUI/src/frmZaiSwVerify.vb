@@ -279,7 +279,7 @@ Partial Public Class frmZaiSwVerify
 
     Private dbDateTime As DateTime
 
-    Private myStopwatch As Stopwatch
+    Private myStopwatch As New Stopwatch
 
     Private shohizeiSetting As ZaiShohizeiSetting
 
@@ -291,8 +291,8 @@ Partial Public Class frmZaiSwVerify
     Private _SeikyuKbnData As ReadOnlyCollection(Of ZaiFwSeikyuKbnData)
 
     ' 月数計算ロジックゲートウェイ
-    Private tsukisuCalcLogicGW As ZaiFwTsukisuCalcLogicGW
-    Private seikyuKbnLogicGW As ZaiFwSeikyuKbnLogicGW
+    Private tsukisuCalcLogicGW As New ZaiFwTsukisuCalcLogicGW
+    Private seikyuKbnLogicGW As New ZaiFwSeikyuKbnLogicGW
     ' 金額分離仕訳ロジックゲートウェイ
     Private zeigakuBunriGW As Fw2.UI.ServiceGateway.ZaiFw2ZeigakuShiwakeBunriLogicGW
 

@@ -305,9 +305,9 @@ Partial Public Class frmZaiSwZaimu2InputBase
             rowTannitsu.NKashiSeikyuKbnName = uclKashiSeikyuKbn.GetSeikyuKbnName
         Else
             ' With consumption tax off, both sides take the default tax classes. The billing
-            ' class code and name come from the first SeikyuKbnData entry whose BunruiCode
+            ' class code and name come from the first SeikyuKbnData entry whose SeikyuKbn
             ' matches. When none matches, the code is null and the name is empty.
-            Dim shohizeiKbnRow As ZaiFwShohizeiKbnData
+            Dim shohizeiKbnRow As Zai.Fw2.Data.ZaiFw2ShiwakeShohizeiKbnDefaultSetteiOutputData
             Dim seikyuKbnRow As ZaiFwSeikyuKbnData
 
             '初期表示の消費税区分を貸方と借方毎に読み込む
@@ -319,7 +319,7 @@ Partial Public Class frmZaiSwZaimu2InputBase
             rowTannitsu.KariZeiritsuKbn = shohizeiKbnRow.KariZeiritsuKbn
             seikyuKbnRow =
                 (From item In SeikyuKbnData
-                 Where item.BunruiCode = shohizeiKbnRow.KariSeikyuKbn).FirstOrDefault
+                 Where item.SeikyuKbn = shohizeiKbnRow.KariSeikyuKbn).FirstOrDefault
             If seikyuKbnRow IsNot Nothing Then
                 rowTannitsu.KariSeikyuKbnCode = seikyuKbnRow.Code
                 rowTannitsu.KariSeikyuKbnName = seikyuKbnRow.HyojiName
@@ -333,7 +333,7 @@ Partial Public Class frmZaiSwZaimu2InputBase
             rowTannitsu.KashiZeiritsuKbn = shohizeiKbnRow.KashiZeiritsuKbn
             seikyuKbnRow =
                 (From item In SeikyuKbnData
-                 Where item.BunruiCode = shohizeiKbnRow.KashiSeikyuKbn).FirstOrDefault
+                 Where item.SeikyuKbn = shohizeiKbnRow.KashiSeikyuKbn).FirstOrDefault
             If seikyuKbnRow IsNot Nothing Then
                 rowTannitsu.KashiSeikyuKbnCode = seikyuKbnRow.Code
                 rowTannitsu.KashiSeikyuKbnName = seikyuKbnRow.HyojiName

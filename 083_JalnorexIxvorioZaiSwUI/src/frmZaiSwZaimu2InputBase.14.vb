@@ -507,7 +507,7 @@ Partial Public Class frmZaiSwZaimu2InputBase
 
         Dim inputData As New ZaiFw2ZeigakuShiwakeBunriInputData
 
-        Dim ShiwakeRow As M_ZaiShiwakeDenpyoRow = inputData.CShiwakeDs.M_ZaiShiwakeDenpyo.NewM_ZaiShiwakeDenpyoRow()
+        Dim ShiwakeRow As ZaiShiwakeDenpyoData.M_ZaiShiwakeDenpyoRow = inputData.CShiwakeDs.M_ZaiShiwakeDenpyo.NewM_ZaiShiwakeDenpyoRow()
         ' キー用の項目をセットする
         ShiwakeRow.JimushoID = UserContext.JimushoID
         ShiwakeRow.NaibuID = UserContext.Komonsaki.NaibuID

@@ -597,7 +597,7 @@ Partial Public Class frmZaiSwZaimu2InputBase
     ''' </summary>
     ''' <param name="tsukisu">月数</param>
     ''' <returns>他者使用区分</returns>
-    Protected Function GetUseOtherUserFlg(Optional ByVal tsukisu As Integer = -1) As Boolean
+    Protected Overloads Function GetUseOtherUserFlg(Optional ByVal tsukisu As Integer = -1) As Boolean
         ' -1 means the month and day are taken from the date fields.
         If tsukisu = -1 Then
             Return GetUseOtherUserFlg(Convert.ToInt32(txtDenpyoDateMonth.CalculateValue), Convert.ToInt32(txtDenpyoDateDay.CalculateValue))

@@ -532,7 +532,7 @@ Partial Public Class frmZaiSwZaimu2InputBase
 
         Try
             ' SF5 is set on Enter, which fires before GotFocus.
-            SetFunctionSF5Key()
+            SetFunctionSF5Key(sender)
         Catch ex As Exception
             ShowErrorMessage("付箋紙にフォーカスする時に例外が発生しました", ex)
         End Try

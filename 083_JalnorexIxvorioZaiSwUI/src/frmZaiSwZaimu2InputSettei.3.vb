@@ -324,7 +324,7 @@ Partial Public Class frmZaiSwZaimu2InputSettei
         ' form closes and a change is detected.
         Try
             '全て初期値へ戻しますか？
-            If ShowMessage(UserContext, "Zai_Con_BackDefaultZenKomoku", "", "", "", "", "", "") = DialogResult.Yes Then
+            If UIUtil.ShowMessage(UserContext, "Zai_Con_BackDefaultZenKomoku", "", "", "", "", "", "") = DialogResult.Yes Then
 
                 optTanitsuMonthInputSettei1.Checked = True      '単項目入力_月（1行目: 単項目月）
                 optTanitsuDayInputSettei0.Checked = True        '単項目入力_日（1行目: 単項目日）

@@ -25,14 +25,15 @@ Public Class ZaiFwSeikyuKbnLogicGW
 
     '2012/01/30 ADD
     '請求区分リストの取得処理　すべて
-    Public Function GetSeikyuKbnMaster(ByVal userContext As UserContextData, ByVal targetDateFrom As Date, ByVal targetDateTo As Date, _
-                                 ByVal useKeikasochiOutSide As Boolean, ByVal useKeikasochiKimatsu As Boolean) As ReadOnlyCollection(Of ZaiFwSeikyuKbnData)
-        ' The range is sent as from, then to. Both are Date values, so swapping them still
-        ' compiles, and the service receives them by position.
-        Return ReuseInvoke(userContext, "GetSeikyuKbnMaster", _
-                             targetDateFrom, targetDateTo, _
-                             useKeikasochiOutSide, _
-                             useKeikasochiKimatsu)
+    Public Function GetSeikyuKbnMaster(ByVal aUserContext As UserContextData, ByVal aJigyoNendo As Date, ByVal aValidDate As Date, _
+                                 ByVal aKeikasochiOutSideKbn As Boolean, ByVal aKeikasochiKimatsuKbn As Boolean) As ReadOnlyCollection(Of ZaiFwSeikyuKbnData)
+        ' The range is sent as from (the fiscal year), then to (the valid date), under the names
+        ' the callers pass them by. Both are Date values, so swapping them still compiles, and the
+        ' service receives them by position.
+        Return ReuseInvoke(aUserContext, "GetSeikyuKbnMaster", _
+                             aJigyoNendo, aValidDate, _
+                             aKeikasochiOutSideKbn, _
+                             aKeikasochiKimatsuKbn)
     End Function
 
     '2011/12/29 ADD

@@ -3533,6 +3533,52 @@ Public Class ZaiFwGetsujiSelector
         ChangeUnFixInput = 7            '入力済仕訳入力済み選択不可
         UsedOtherUserNoInput = 8        '未入力他ユーザー使用中
         UsedOtherUserInput = 9          '入力済他ユーザー使用中
+        ' 派生画面が同じ状態を別の名前で呼ぶもの(呼び出し箇所の処理から)
+        ' デザイナーの既定値
+        [Default] = NoInput
+        None = NoInput
+        NotSelected = NoInput
+        Kessan = NoInput
+        Disable = NoInput
+        Default1 = NoInput
+        Current = NoInput
+        ' 未入力・入力済
+        Empty = NoInput
+        Used = Input
+        ' 他ユーザー使用中(優先中・専有中)
+        EditOtherUser = UsedOtherUserNoInput
+        EditAlreadyOtherUser = UsedOtherUserInput
+        NewYusen = UsedOtherUserNoInput
+        NewSenyu = UsedOtherUserNoInput
+        Yusen = UsedOtherUserInput
+        Senyu = UsedOtherUserInput
+        ' 確定・決定済(仕訳入力済)の月
+        Kakutei = Fix
+        KessanKakute = Fix
+        KessanSetteiKanryou = Fix
+        KichoKakutei = Fix
+        TsukihkutjKakutei = Fix
+        TsukiKakutei = Fix
+        TsukiKomokuKoteiKakutei = Fix
+        TsukiTeshiwake = Fix
+        TsukiRyoshusho = Fix
+        TsukiMitsumori = Fix
+        Lock = Fix
+        Locked = Fix
+        ZenKessan = Fix
+        KessantiKariIkuseiZumi = Fix
+        KessantiIkuseiZumi = Fix
+        ZenjigyonendoKessantsuki = Fix
+        TemporarilyFixedSales = Fix
+        TemporarilyFixedExpenditures = Fix
+        TouGetsuFixed = Fix
+        KiMatsuFixed = Fix
+        Reflected2GO = Fix
+        Flag2GO = Fix
+        ' 仮・電子帳簿(入力可)
+        Reflected = Input
+        TempDenchoOnly = Input
+        Flagged = Input
     End Enum
 
     ''' <summary>

@@ -607,7 +607,7 @@ Public Class ZaiFwSeikyuKbnComboEditor
     ''' <param name="findTarget">検索の対象アイテム</param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Function FindObject(ByVal obj As Object, ByVal startIndex As Integer, ByVal findTarget As TargetMember) As Integer
+    Public Function FindObject(ByVal obj As Object, Optional ByVal startIndex As Integer = -1, Optional ByVal findTarget As TargetMember = TargetMember.Value) As Integer
         Return Me.cboSeikyuKbn.FindObject(obj, startIndex, findTarget)
     End Function
 

@@ -535,6 +535,11 @@ Public Class ZaiFwShiwakeInputBaseDataHolder
             _MiseiKojiShisyutsukinNaibuID = value
         End Set
     End Property
+    ''' <summary>画面の拡大区分(FormExpansionType の値。0 は拡大なし)</summary>
+    Public Enum EnumExpansionType
+        NoExpansion = 0
+    End Enum
+
     Public Property FormExpansionType() As Integer
         Get
             Return m_FormExpansionType

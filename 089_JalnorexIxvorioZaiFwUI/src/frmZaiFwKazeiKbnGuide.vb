@@ -8,7 +8,7 @@ Public Class frmZaiFwKazeiKbnGuide
 
     Private isInitialize As Boolean = False
 
-    Private m_GuideType As String
+    Private m_GuideType As String = ""
     <Description("ガイドタイプを取得または設定します"),
     Category("Jalnorex"),
     DefaultValue("")>
@@ -25,7 +25,7 @@ Public Class frmZaiFwKazeiKbnGuide
         End Set
     End Property
 
-    Private m_KazeiType As String
+    Private m_KazeiType As String = ""
     <DefaultValue(""), Description("課税タイプを取得または設定します"), Category("Jalnorex")> _
     Public Property KazeiType() As String
         Get
@@ -190,7 +190,8 @@ Public Class frmZaiFwKazeiKbnGuide
 
         Dim newRow As DataRow
         Dim LogicGW As New ZaiFwShohizeiKbnLogicGW
-        m_GuideData = LogicGW.GetKazeiKbnList(UserContext, Kazeids, JigyobunruiType, KazeiType, GuideType, m_KiKbn, m_IsInvalidKazeiKbnUse)
+        ' Nothing (no category matches) is read as an empty list.
+        m_GuideData = If(LogicGW.GetKazeiKbnList(UserContext, Kazeids, JigyobunruiType, KazeiType, GuideType, m_KiKbn, m_IsInvalidKazeiKbnUse), New ZaiFwKazeiKbnData() {})
 
         '課税区分が主勘定と同じ課税区分取得
         Dim jigyoView As New DataView(Kazeids.M_ZaiKazeiKbn)
@@ -203,7 +204,9 @@ Public Class frmZaiFwKazeiKbnGuide
             ds.M_ZaiKazeiKbn.Merge(jigyoView.ToTable)
             ' Built with JigyobunruiType True and KazeiType "1" whatever this guide's own
             ' settings are; only GuideType, period and licence settings follow the properties.
-            Me.m_GuideData2.AddRange(LogicGW.GetKazeiKbnList(UserContext, ds, True, "1", GuideType, m_KiKbn, m_IsInvalidKazeiKbnUse))
+            ' The logic returns Nothing when no category matches; nothing is added then.
+            Dim jigyoList = LogicGW.GetKazeiKbnList(UserContext, ds, True, "1", GuideType, m_KiKbn, m_IsInvalidKazeiKbnUse)
+            If jigyoList IsNot Nothing Then Me.m_GuideData2.AddRange(jigyoList)
         End Using
 
         Me.Guideds = New DataSet("Kazeids")

@@ -523,6 +523,13 @@ Partial Public Class frmZaiFwShiwakeInputBase
             End If
         End If
 
+        '登録番号が一致する取引先
+        If Me.TorihikisakiData IsNot Nothing Then
+            result.AppropriatelyTorihikisakiCodeList = Me.TorihikisakiData.M_CmmTorihikisaki _
+                .Where(Function(row) row.InvoiceNumber <> String.Empty AndAlso If(row.InvoiceNumber.ToUpper.StartsWith("T"), row.InvoiceNumber, "T" & row.InvoiceNumber) = invoiceNumber) _
+                .Select(Function(row) row.TorihikisakiID).ToList()
+        End If
+
         Return result
     End Function
 

@@ -560,6 +560,33 @@ Partial Public Class frmZaiFwShiwakeInputBase
         ''' 例：特定収入対象
         ''' </remarks>
         MenzeiShiire = 2
+        ' 派生画面が同じ区分を別の名前で呼ぶもの(呼び出し箇所の処理から: 特例名・インボイス特例は 1、
+        ' 税抜金額の表示・3万円判定・税額分離は 2)
+        Seikyu = Tokurei
+        SeikyuKbn = Tokurei
+        ShohizeiKirisute = Tokurei
+        SEIKYU_KEIKAKBN = Tokurei
+        SEIKYU_UNU_KEISAN = Tokurei
+        KariKasi = Tokurei
+        Input = Tokurei
+        HyojiSeigyo = Tokurei
+        ExceptionalInvoiceControl = Tokurei
+        InvoiceTokurei = Tokurei
+        InvoiceTokureiLoad = Tokurei
+        Nyuryoku = Tokurei
+        Invoice = Tokurei
+        Invoice発行事業者 = Tokurei
+        InvoiceKbn = Tokurei
+        NotShowButZeinuki = MenzeiShiire
+        Zatsusonshi = MenzeiShiire
+        InputKbn = MenzeiShiire
+        Kanzan = MenzeiShiire
+        KariKasiBoth = MenzeiShiire
+        Shiire = MenzeiShiire
+        Zero = MenzeiShiire
+        Bunri = MenzeiShiire
+        KariKashiOrRed = MenzeiShiire
+        Next2InputDenpyo = MenzeiShiire
     End Enum
 
     ''' <summary>
@@ -578,6 +605,18 @@ Partial Public Class frmZaiFwShiwakeInputBase
         ''' </summary>
         Dim IsPastHistory As Boolean
         Dim ErrorMessage As String
+        ''' <summary>
+        ''' 登録番号が一致した取引先のコード(一致がなければ空)
+        ''' </summary>
+        Private m_TorihikisakiCodeList As List(Of String)
+        Public Property AppropriatelyTorihikisakiCodeList As List(Of String)
+            Get
+                Return If(m_TorihikisakiCodeList, New List(Of String))
+            End Get
+            Set(value As List(Of String))
+                m_TorihikisakiCodeList = value
+            End Set
+        End Property
     End Structure
 
 #End Region

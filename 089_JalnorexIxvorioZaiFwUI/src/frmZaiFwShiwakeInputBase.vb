@@ -170,12 +170,12 @@ Partial Public Class frmZaiFwShiwakeInputBase
     ''' 仕訳メニュー画面を表すフィールド（単一表示させる為）
     ''' </summary>
     ''' <remarks></remarks>
-    Private WithEvents mnuZaiShiwakeMenu As ZaiFwShiwakeMenu
+    Protected Friend WithEvents mnuZaiShiwakeMenu As ZaiFwShiwakeMenu
     ''' <summary>
     ''' 証憑画像表示用フォーム
     ''' </summary>
     ''' <remarks></remarks>
-    Private WithEvents frmReciptImage As frmZaiFwVoucherImage
+    Protected Friend WithEvents frmReciptImage As frmZaiFwVoucherImage
 
     Private myProgress As Framework.UI.JalnorexProgressDialog
 

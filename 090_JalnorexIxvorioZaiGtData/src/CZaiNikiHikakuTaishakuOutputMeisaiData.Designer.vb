@@ -535,7 +535,7 @@ Partial Public Class CZaiNikiHikakuTaishakuOutputMeisaiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiNikiHikakuTaishakuOutputMeisaiRow(ByVal KasenKbn As String, ByVal Tsukisu As Integer, ByVal HyoKbn As Integer, ByVal GyoRenban As Integer, ByVal GyoKbn As Integer, ByVal KamokuNameLeftKakko As String, ByVal KamokuNameRightKakko As String, ByVal KamokuName As String, ByVal KamokuCode As Integer, ByVal KishuZanKingaku As Decimal, ByVal KishuZanKoseihi As String, ByVal ZenZanKingaku As Decimal, ByVal ZenZanKoseihi As String, ByVal TokiKingaku As Decimal, ByVal TokiKoseihi As Decimal, ByVal ZenkihiZogen As String, ByVal Hiritsu As Decimal, ByVal TokiZogen As String, ByVal AmikakeKbn As String) As C_ZaiNikiHikakuTaishakuOutputMeisaiRow
+        Public Overloads Function AddC_ZaiNikiHikakuTaishakuOutputMeisaiRow(ByVal KasenKbn As String, ByVal Tsukisu As Integer, ByVal HyoKbn As Integer, ByVal GyoRenban As Integer, ByVal GyoKbn As Integer, ByVal KamokuNameLeftKakko As String, ByVal KamokuNameRightKakko As String, ByVal KamokuName As String, ByVal KamokuCode As Integer, ByVal KishuZanKingaku As Decimal, ByVal KishuZanKoseihi As String, ByVal ZenZanKingaku As Decimal, ByVal ZenZanKoseihi As String, ByVal TokiKingaku As Decimal, ByVal TokiKoseihi As Decimal, ByVal ZenkihiZogen As Decimal, ByVal Hiritsu As Decimal, ByVal TokiZogen As Decimal, ByVal AmikakeKbn As String) As C_ZaiNikiHikakuTaishakuOutputMeisaiRow
             Dim rowC_ZaiNikiHikakuTaishakuOutputMeisaiRow As C_ZaiNikiHikakuTaishakuOutputMeisaiRow = CType(Me.NewRow,C_ZaiNikiHikakuTaishakuOutputMeisaiRow)
             Dim columnValuesArray() As Object = New Object() {KasenKbn, Tsukisu, HyoKbn, GyoRenban, GyoKbn, KamokuNameLeftKakko, KamokuNameRightKakko, KamokuName, KamokuCode, KishuZanKingaku, KishuZanKoseihi, ZenZanKingaku, ZenZanKoseihi, TokiKingaku, TokiKoseihi, ZenkihiZogen, Hiritsu, TokiZogen, AmikakeKbn}
             rowC_ZaiNikiHikakuTaishakuOutputMeisaiRow.ItemArray = columnValuesArray
@@ -614,11 +614,11 @@ Partial Public Class CZaiNikiHikakuTaishakuOutputMeisaiData
             MyBase.Columns.Add(Me.columnTokiKingaku)
             Me.columnTokiKoseihi = New Global.System.Data.DataColumn("TokiKoseihi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTokiKoseihi)
-            Me.columnZenkihiZogen = New Global.System.Data.DataColumn("ZenkihiZogen", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnZenkihiZogen = New Global.System.Data.DataColumn("ZenkihiZogen", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenkihiZogen)
             Me.columnHiritsu = New Global.System.Data.DataColumn("Hiritsu", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHiritsu)
-            Me.columnTokiZogen = New Global.System.Data.DataColumn("TokiZogen", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTokiZogen = New Global.System.Data.DataColumn("TokiZogen", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTokiZogen)
             Me.columnAmikakeKbn = New Global.System.Data.DataColumn("AmikakeKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAmikakeKbn)
@@ -1133,10 +1133,10 @@ Partial Public Class CZaiNikiHikakuTaishakuOutputMeisaiData
             End Set
         End Property
         
-        Public Property ZenkihiZogen() As String
+        Public Property ZenkihiZogen() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiNikiHikakuTaishakuOutputMeisai.ZenkihiZogenColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiNikiHikakuTaishakuOutputMeisai.ZenkihiZogenColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNikiHikakuTaishakuOutputMeisai' にある列 'ZenkihiZogen' の値は DBNull です。", e)
                 End Try
@@ -1181,10 +1181,10 @@ Partial Public Class CZaiNikiHikakuTaishakuOutputMeisaiData
             End Set
         End Property
         
-        Public Property TokiZogen() As String
+        Public Property TokiZogen() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiNikiHikakuTaishakuOutputMeisai.TokiZogenColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiNikiHikakuTaishakuOutputMeisai.TokiZogenColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNikiHikakuTaishakuOutputMeisai' にある列 'TokiZogen' の値は DBNull です。", e)
                 End Try

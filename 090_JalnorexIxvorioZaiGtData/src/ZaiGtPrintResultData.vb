@@ -27,6 +27,13 @@ Public Class ZaiGtSuitochoResultData
 		Yokin
 		Urikake
 		Kaikake
+		''' <summary>
+		''' 科目個別・科目個別(順)・顧問先個別: the ledger kinds whose report adds the group layer (063
+		''' ZaiGtSuitochoOutputEdit); codes after the four above.
+		''' </summary>
+		KamokuKobetsu
+		KamokuKobetsuOrder
+		KomonsakiKobetsu
 	End Enum
 #End Region
 #Region "プロパティー"

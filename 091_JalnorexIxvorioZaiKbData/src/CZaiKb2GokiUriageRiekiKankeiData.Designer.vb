@@ -303,6 +303,8 @@ Partial Public Class CZaiKb2GokiUriageRiekiKankeiData
         
         Private columnZennenHi As Global.System.Data.DataColumn
         
+        Private columnKomokuShikibetsuID As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -459,6 +461,14 @@ Partial Public Class CZaiKb2GokiUriageRiekiKankeiData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KomokuShikibetsuIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKomokuShikibetsuID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -495,9 +505,9 @@ Partial Public Class CZaiKb2GokiUriageRiekiKankeiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiKb2GokiUriageRiekiKankeiRow(ByVal HyojiName As String, ByVal YonkiMaeKingaku As Decimal, ByVal YonkiMaeUriageHi As Integer, ByVal SankiMaeKingaku As Decimal, ByVal SankiMaeUriageHi As Integer, ByVal SankiMaeZennenHi As Integer, ByVal ZenzenkiKingaku As Decimal, ByVal ZenzenkiUriageHi As Integer, ByVal ZenzenkiZennenHi As Integer, ByVal ZennenKingaku As Decimal, ByVal ZenkiUriageHi As Integer, ByVal ZenkiZennenHi As Integer, ByVal Kingaku As Decimal, ByVal UriageHi As Integer, ByVal ZennenHi As Integer) As C_ZaiKb2GokiUriageRiekiKankeiRow
+        Public Overloads Function AddC_ZaiKb2GokiUriageRiekiKankeiRow(ByVal HyojiName As String, ByVal YonkiMaeKingaku As Decimal, ByVal YonkiMaeUriageHi As Integer, ByVal SankiMaeKingaku As Decimal, ByVal SankiMaeUriageHi As Integer, ByVal SankiMaeZennenHi As Integer, ByVal ZenzenkiKingaku As Decimal, ByVal ZenzenkiUriageHi As Integer, ByVal ZenzenkiZennenHi As Integer, ByVal ZennenKingaku As Decimal, ByVal ZenkiUriageHi As Integer, ByVal ZenkiZennenHi As Integer, ByVal Kingaku As Decimal, ByVal UriageHi As Integer, ByVal ZennenHi As Integer, ByVal KomokuShikibetsuID As Integer) As C_ZaiKb2GokiUriageRiekiKankeiRow
             Dim rowC_ZaiKb2GokiUriageRiekiKankeiRow As C_ZaiKb2GokiUriageRiekiKankeiRow = CType(Me.NewRow,C_ZaiKb2GokiUriageRiekiKankeiRow)
-            Dim columnValuesArray() As Object = New Object() {HyojiName, YonkiMaeKingaku, YonkiMaeUriageHi, SankiMaeKingaku, SankiMaeUriageHi, SankiMaeZennenHi, ZenzenkiKingaku, ZenzenkiUriageHi, ZenzenkiZennenHi, ZennenKingaku, ZenkiUriageHi, ZenkiZennenHi, Kingaku, UriageHi, ZennenHi}
+            Dim columnValuesArray() As Object = New Object() {HyojiName, YonkiMaeKingaku, YonkiMaeUriageHi, SankiMaeKingaku, SankiMaeUriageHi, SankiMaeZennenHi, ZenzenkiKingaku, ZenzenkiUriageHi, ZenzenkiZennenHi, ZennenKingaku, ZenkiUriageHi, ZenkiZennenHi, Kingaku, UriageHi, ZennenHi, KomokuShikibetsuID}
             rowC_ZaiKb2GokiUriageRiekiKankeiRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowC_ZaiKb2GokiUriageRiekiKankeiRow)
             Return rowC_ZaiKb2GokiUriageRiekiKankeiRow
@@ -535,6 +545,7 @@ Partial Public Class CZaiKb2GokiUriageRiekiKankeiData
             Me.columnKingaku = MyBase.Columns("Kingaku")
             Me.columnUriageHi = MyBase.Columns("UriageHi")
             Me.columnZennenHi = MyBase.Columns("ZennenHi")
+            Me.columnKomokuShikibetsuID = MyBase.Columns("KomokuShikibetsuID")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -570,6 +581,8 @@ Partial Public Class CZaiKb2GokiUriageRiekiKankeiData
             MyBase.Columns.Add(Me.columnUriageHi)
             Me.columnZennenHi = New Global.System.Data.DataColumn("ZennenHi", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZennenHi)
+            Me.columnKomokuShikibetsuID = New Global.System.Data.DataColumn("KomokuShikibetsuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKomokuShikibetsuID)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1072,6 +1085,30 @@ Partial Public Class CZaiKb2GokiUriageRiekiKankeiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKomokuShikibetsuID() As Object
+            Get
+                Return Me(Me.tableC_ZaiKb2GokiUriageRiekiKankei.KomokuShikibetsuIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKb2GokiUriageRiekiKankei.KomokuShikibetsuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KomokuShikibetsuID() As Integer
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiKb2GokiUriageRiekiKankei.KomokuShikibetsuIDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKb2GokiUriageRiekiKankei' にある列 'KomokuShikibetsuID' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKb2GokiUriageRiekiKankei.KomokuShikibetsuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsHyojiNameNull() As Boolean
             Return Me.IsNull(Me.tableC_ZaiKb2GokiUriageRiekiKankei.HyojiNameColumn.ColumnName)
         End Function
@@ -1248,6 +1285,18 @@ Partial Public Class CZaiKb2GokiUriageRiekiKankeiData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetZennenHiNull()
             Me(Me.tableC_ZaiKb2GokiUriageRiekiKankei.ZennenHiColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKomokuShikibetsuIDNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKb2GokiUriageRiekiKankei.KomokuShikibetsuIDColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKomokuShikibetsuIDNull()
+            Me(Me.tableC_ZaiKb2GokiUriageRiekiKankei.KomokuShikibetsuIDColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

@@ -415,7 +415,7 @@ Partial Public Class CZaiKb2GokiUriageRiekiKankeiHeaderData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiKb2GokiUriageRiekiKankeiHeaderRow(ByVal HyojiJigyoNendoFrom As String, ByVal HyojiJigyoNendoTo As String, ByVal HyojiHeaderYonkiMae As String, ByVal HyojiHeaderSankiMae As String, ByVal HyojiHeaderZenzenki As String, ByVal HyojiHeaderZenki As String, ByVal HyojiHeaderToki As String) As C_ZaiKb2GokiUriageRiekiKankeiHeaderRow
+        Public Overloads Function AddC_ZaiKb2GokiUriageRiekiKankeiHeaderRow(ByVal HyojiJigyoNendoFrom As Integer, ByVal HyojiJigyoNendoTo As Integer, ByVal HyojiHeaderYonkiMae As String, ByVal HyojiHeaderSankiMae As String, ByVal HyojiHeaderZenzenki As String, ByVal HyojiHeaderZenki As String, ByVal HyojiHeaderToki As String) As C_ZaiKb2GokiUriageRiekiKankeiHeaderRow
             Dim rowC_ZaiKb2GokiUriageRiekiKankeiHeaderRow As C_ZaiKb2GokiUriageRiekiKankeiHeaderRow = CType(Me.NewRow,C_ZaiKb2GokiUriageRiekiKankeiHeaderRow)
             Dim columnValuesArray() As Object = New Object() {HyojiJigyoNendoFrom, HyojiJigyoNendoTo, HyojiHeaderYonkiMae, HyojiHeaderSankiMae, HyojiHeaderZenzenki, HyojiHeaderZenki, HyojiHeaderToki}
             rowC_ZaiKb2GokiUriageRiekiKankeiHeaderRow.ItemArray = columnValuesArray
@@ -452,9 +452,9 @@ Partial Public Class CZaiKb2GokiUriageRiekiKankeiHeaderData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnHyojiJigyoNendoFrom = New Global.System.Data.DataColumn("HyojiJigyoNendoFrom", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnHyojiJigyoNendoFrom = New Global.System.Data.DataColumn("HyojiJigyoNendoFrom", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHyojiJigyoNendoFrom)
-            Me.columnHyojiJigyoNendoTo = New Global.System.Data.DataColumn("HyojiJigyoNendoTo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnHyojiJigyoNendoTo = New Global.System.Data.DataColumn("HyojiJigyoNendoTo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHyojiJigyoNendoTo)
             Me.columnHyojiHeaderYonkiMae = New Global.System.Data.DataColumn("HyojiHeaderYonkiMae", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHyojiHeaderYonkiMae)
@@ -617,10 +617,10 @@ Partial Public Class CZaiKb2GokiUriageRiekiKankeiHeaderData
             End Set
         End Property
         
-        Public Property HyojiJigyoNendoFrom() As String
+        Public Property HyojiJigyoNendoFrom() As Integer
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKb2GokiUriageRiekiKankeiHeader.HyojiJigyoNendoFromColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiKb2GokiUriageRiekiKankeiHeader.HyojiJigyoNendoFromColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKb2GokiUriageRiekiKankeiHeader' にある列 'HyojiJigyoNendoFrom' の値は DBNull です。", e)
                 End Try
@@ -641,10 +641,10 @@ Partial Public Class CZaiKb2GokiUriageRiekiKankeiHeaderData
             End Set
         End Property
         
-        Public Property HyojiJigyoNendoTo() As String
+        Public Property HyojiJigyoNendoTo() As Integer
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKb2GokiUriageRiekiKankeiHeader.HyojiJigyoNendoToColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiKb2GokiUriageRiekiKankeiHeader.HyojiJigyoNendoToColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKb2GokiUriageRiekiKankeiHeader' にある列 'HyojiJigyoNendoTo' の値は DBNull です。", e)
                 End Try

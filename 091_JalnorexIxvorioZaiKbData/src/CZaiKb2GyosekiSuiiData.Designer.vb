@@ -299,6 +299,8 @@ Partial Public Class CZaiKb2GyosekiSuiiData
         
         Private columnKingaku12 As Global.System.Data.DataColumn
         
+        Private columnKomokuShikibetsuID As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -439,6 +441,14 @@ Partial Public Class CZaiKb2GyosekiSuiiData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KomokuShikibetsuIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKomokuShikibetsuID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -475,9 +485,9 @@ Partial Public Class CZaiKb2GyosekiSuiiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiKb2GyosekiSuiiRow(ByVal HyojiName As String, ByVal Kingaku1 As Decimal, ByVal Kingaku2 As Decimal, ByVal Kingaku3 As Decimal, ByVal Kingaku4 As Decimal, ByVal Kingaku5 As Decimal, ByVal Kingaku6 As Decimal, ByVal Kingaku7 As Decimal, ByVal Kingaku8 As Decimal, ByVal Kingaku9 As Decimal, ByVal Kingaku10 As Decimal, ByVal Kingaku11 As Decimal, ByVal Kingaku12 As Decimal) As C_ZaiKb2GyosekiSuiiRow
+        Public Overloads Function AddC_ZaiKb2GyosekiSuiiRow(ByVal HyojiName As String, ByVal Kingaku1 As Decimal, ByVal Kingaku2 As Decimal, ByVal Kingaku3 As Decimal, ByVal Kingaku4 As Decimal, ByVal Kingaku5 As Decimal, ByVal Kingaku6 As Decimal, ByVal Kingaku7 As Decimal, ByVal Kingaku8 As Decimal, ByVal Kingaku9 As Decimal, ByVal Kingaku10 As Decimal, ByVal Kingaku11 As Decimal, ByVal Kingaku12 As Decimal, ByVal KomokuShikibetsuID As Integer) As C_ZaiKb2GyosekiSuiiRow
             Dim rowC_ZaiKb2GyosekiSuiiRow As C_ZaiKb2GyosekiSuiiRow = CType(Me.NewRow,C_ZaiKb2GyosekiSuiiRow)
-            Dim columnValuesArray() As Object = New Object() {HyojiName, Kingaku1, Kingaku2, Kingaku3, Kingaku4, Kingaku5, Kingaku6, Kingaku7, Kingaku8, Kingaku9, Kingaku10, Kingaku11, Kingaku12}
+            Dim columnValuesArray() As Object = New Object() {HyojiName, Kingaku1, Kingaku2, Kingaku3, Kingaku4, Kingaku5, Kingaku6, Kingaku7, Kingaku8, Kingaku9, Kingaku10, Kingaku11, Kingaku12, KomokuShikibetsuID}
             rowC_ZaiKb2GyosekiSuiiRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowC_ZaiKb2GyosekiSuiiRow)
             Return rowC_ZaiKb2GyosekiSuiiRow
@@ -513,6 +523,7 @@ Partial Public Class CZaiKb2GyosekiSuiiData
             Me.columnKingaku10 = MyBase.Columns("Kingaku10")
             Me.columnKingaku11 = MyBase.Columns("Kingaku11")
             Me.columnKingaku12 = MyBase.Columns("Kingaku12")
+            Me.columnKomokuShikibetsuID = MyBase.Columns("KomokuShikibetsuID")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -544,6 +555,8 @@ Partial Public Class CZaiKb2GyosekiSuiiData
             MyBase.Columns.Add(Me.columnKingaku11)
             Me.columnKingaku12 = New Global.System.Data.DataColumn("Kingaku12", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKingaku12)
+            Me.columnKomokuShikibetsuID = New Global.System.Data.DataColumn("KomokuShikibetsuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKomokuShikibetsuID)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -998,6 +1011,30 @@ Partial Public Class CZaiKb2GyosekiSuiiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKomokuShikibetsuID() As Object
+            Get
+                Return Me(Me.tableC_ZaiKb2GyosekiSuii.KomokuShikibetsuIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKb2GyosekiSuii.KomokuShikibetsuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KomokuShikibetsuID() As Integer
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiKb2GyosekiSuii.KomokuShikibetsuIDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKb2GyosekiSuii' にある列 'KomokuShikibetsuID' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKb2GyosekiSuii.KomokuShikibetsuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsHyojiNameNull() As Boolean
             Return Me.IsNull(Me.tableC_ZaiKb2GyosekiSuii.HyojiNameColumn.ColumnName)
         End Function
@@ -1150,6 +1187,18 @@ Partial Public Class CZaiKb2GyosekiSuiiData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetKingaku12Null()
             Me(Me.tableC_ZaiKb2GyosekiSuii.Kingaku12Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKomokuShikibetsuIDNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKb2GyosekiSuii.KomokuShikibetsuIDColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKomokuShikibetsuIDNull()
+            Me(Me.tableC_ZaiKb2GyosekiSuii.KomokuShikibetsuIDColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

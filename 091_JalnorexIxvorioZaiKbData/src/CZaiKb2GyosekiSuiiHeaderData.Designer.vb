@@ -495,7 +495,7 @@ Partial Public Class CZaiKb2GyosekiSuiiHeaderData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiKb2GyosekiSuiiHeaderRow(ByVal HyojiJigyoNendoFrom As String, ByVal HyojiJigyoNendoTo As String, ByVal Tsuki1 As Integer, ByVal Tsuki2 As Integer, ByVal Tsuki3 As Integer, ByVal Tsuki4 As Integer, ByVal Tsuki5 As Integer, ByVal Tsuki6 As Integer, ByVal Tsuki7 As Integer, ByVal Tsuki8 As Integer, ByVal Tsuki9 As Integer, ByVal Tsuki10 As Integer, ByVal Tsuki11 As Integer, ByVal Tsuki12 As Integer, ByVal YosokuchiKaishiTsukisu As Integer) As C_ZaiKb2GyosekiSuiiHeaderRow
+        Public Overloads Function AddC_ZaiKb2GyosekiSuiiHeaderRow(ByVal HyojiJigyoNendoFrom As Integer, ByVal HyojiJigyoNendoTo As Integer, ByVal Tsuki1 As Integer, ByVal Tsuki2 As Integer, ByVal Tsuki3 As Integer, ByVal Tsuki4 As Integer, ByVal Tsuki5 As Integer, ByVal Tsuki6 As Integer, ByVal Tsuki7 As Integer, ByVal Tsuki8 As Integer, ByVal Tsuki9 As Integer, ByVal Tsuki10 As Integer, ByVal Tsuki11 As Integer, ByVal Tsuki12 As Integer, ByVal YosokuchiKaishiTsukisu As Integer) As C_ZaiKb2GyosekiSuiiHeaderRow
             Dim rowC_ZaiKb2GyosekiSuiiHeaderRow As C_ZaiKb2GyosekiSuiiHeaderRow = CType(Me.NewRow,C_ZaiKb2GyosekiSuiiHeaderRow)
             Dim columnValuesArray() As Object = New Object() {HyojiJigyoNendoFrom, HyojiJigyoNendoTo, Tsuki1, Tsuki2, Tsuki3, Tsuki4, Tsuki5, Tsuki6, Tsuki7, Tsuki8, Tsuki9, Tsuki10, Tsuki11, Tsuki12, YosokuchiKaishiTsukisu}
             rowC_ZaiKb2GyosekiSuiiHeaderRow.ItemArray = columnValuesArray
@@ -540,9 +540,9 @@ Partial Public Class CZaiKb2GyosekiSuiiHeaderData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnHyojiJigyoNendoFrom = New Global.System.Data.DataColumn("HyojiJigyoNendoFrom", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnHyojiJigyoNendoFrom = New Global.System.Data.DataColumn("HyojiJigyoNendoFrom", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHyojiJigyoNendoFrom)
-            Me.columnHyojiJigyoNendoTo = New Global.System.Data.DataColumn("HyojiJigyoNendoTo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnHyojiJigyoNendoTo = New Global.System.Data.DataColumn("HyojiJigyoNendoTo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHyojiJigyoNendoTo)
             Me.columnTsuki1 = New Global.System.Data.DataColumn("Tsuki1", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsuki1)
@@ -721,10 +721,10 @@ Partial Public Class CZaiKb2GyosekiSuiiHeaderData
             End Set
         End Property
         
-        Public Property HyojiJigyoNendoFrom() As String
+        Public Property HyojiJigyoNendoFrom() As Integer
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKb2GyosekiSuiiHeader.HyojiJigyoNendoFromColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiKb2GyosekiSuiiHeader.HyojiJigyoNendoFromColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKb2GyosekiSuiiHeader' にある列 'HyojiJigyoNendoFrom' の値は DBNull です。", e)
                 End Try
@@ -745,10 +745,10 @@ Partial Public Class CZaiKb2GyosekiSuiiHeaderData
             End Set
         End Property
         
-        Public Property HyojiJigyoNendoTo() As String
+        Public Property HyojiJigyoNendoTo() As Integer
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKb2GyosekiSuiiHeader.HyojiJigyoNendoToColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiKb2GyosekiSuiiHeader.HyojiJigyoNendoToColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKb2GyosekiSuiiHeader' にある列 'HyojiJigyoNendoTo' の値は DBNull です。", e)
                 End Try

@@ -295,6 +295,8 @@ Partial Public Class CZaiKb2SankiHikakuPlKoseiData
         
         Private columnZenkiHiZogenGaku As Global.System.Data.DataColumn
         
+        Private columnKomokuShikibetsuID As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -419,6 +421,14 @@ Partial Public Class CZaiKb2SankiHikakuPlKoseiData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KomokuShikibetsuIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKomokuShikibetsuID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -455,9 +465,9 @@ Partial Public Class CZaiKb2SankiHikakuPlKoseiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiKb2SankiHikakuPlKoseiRow(ByVal HyojiName As String, ByVal ZenzennenKingaku As Decimal, ByVal ZenzenkiKoseiHi As Decimal, ByVal ZennenKingaku As Decimal, ByVal ZenkiKoseiHi As Decimal, ByVal ZenkiZenkiHi As Decimal, ByVal ZenkiZenkiHiZogenGaku As Decimal, ByVal Kingaku As Decimal, ByVal KoseiHi As Decimal, ByVal ZenkiHi As String, ByVal ZenkiHiZogenGaku As Decimal) As C_ZaiKb2SankiHikakuPlKoseiRow
+        Public Overloads Function AddC_ZaiKb2SankiHikakuPlKoseiRow(ByVal HyojiName As String, ByVal ZenzennenKingaku As Decimal, ByVal ZenzenkiKoseiHi As Decimal, ByVal ZennenKingaku As Decimal, ByVal ZenkiKoseiHi As Decimal, ByVal ZenkiZenkiHi As Decimal, ByVal ZenkiZenkiHiZogenGaku As Decimal, ByVal Kingaku As Decimal, ByVal KoseiHi As Decimal, ByVal ZenkiHi As Decimal, ByVal ZenkiHiZogenGaku As Decimal, ByVal KomokuShikibetsuID As Integer) As C_ZaiKb2SankiHikakuPlKoseiRow
             Dim rowC_ZaiKb2SankiHikakuPlKoseiRow As C_ZaiKb2SankiHikakuPlKoseiRow = CType(Me.NewRow,C_ZaiKb2SankiHikakuPlKoseiRow)
-            Dim columnValuesArray() As Object = New Object() {HyojiName, ZenzennenKingaku, ZenzenkiKoseiHi, ZennenKingaku, ZenkiKoseiHi, ZenkiZenkiHi, ZenkiZenkiHiZogenGaku, Kingaku, KoseiHi, ZenkiHi, ZenkiHiZogenGaku}
+            Dim columnValuesArray() As Object = New Object() {HyojiName, ZenzennenKingaku, ZenzenkiKoseiHi, ZennenKingaku, ZenkiKoseiHi, ZenkiZenkiHi, ZenkiZenkiHiZogenGaku, Kingaku, KoseiHi, ZenkiHi, ZenkiHiZogenGaku, KomokuShikibetsuID}
             rowC_ZaiKb2SankiHikakuPlKoseiRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowC_ZaiKb2SankiHikakuPlKoseiRow)
             Return rowC_ZaiKb2SankiHikakuPlKoseiRow
@@ -491,6 +501,7 @@ Partial Public Class CZaiKb2SankiHikakuPlKoseiData
             Me.columnKoseiHi = MyBase.Columns("KoseiHi")
             Me.columnZenkiHi = MyBase.Columns("ZenkiHi")
             Me.columnZenkiHiZogenGaku = MyBase.Columns("ZenkiHiZogenGaku")
+            Me.columnKomokuShikibetsuID = MyBase.Columns("KomokuShikibetsuID")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -514,10 +525,12 @@ Partial Public Class CZaiKb2SankiHikakuPlKoseiData
             MyBase.Columns.Add(Me.columnKingaku)
             Me.columnKoseiHi = New Global.System.Data.DataColumn("KoseiHi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKoseiHi)
-            Me.columnZenkiHi = New Global.System.Data.DataColumn("ZenkiHi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnZenkiHi = New Global.System.Data.DataColumn("ZenkiHi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenkiHi)
             Me.columnZenkiHiZogenGaku = New Global.System.Data.DataColumn("ZenkiHiZogenGaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenkiHiZogenGaku)
+            Me.columnKomokuShikibetsuID = New Global.System.Data.DataColumn("KomokuShikibetsuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKomokuShikibetsuID)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -885,10 +898,10 @@ Partial Public Class CZaiKb2SankiHikakuPlKoseiData
             End Set
         End Property
         
-        Public Property ZenkiHi() As String
+        Public Property ZenkiHi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKb2SankiHikakuPlKosei.ZenkiHiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKb2SankiHikakuPlKosei.ZenkiHiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKb2SankiHikakuPlKosei' にある列 'ZenkiHi' の値は DBNull です。", e)
                 End Try
@@ -919,6 +932,30 @@ Partial Public Class CZaiKb2SankiHikakuPlKoseiData
             End Get
             Set
                 Me(Me.tableC_ZaiKb2SankiHikakuPlKosei.ZenkiHiZogenGakuColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKomokuShikibetsuID() As Object
+            Get
+                Return Me(Me.tableC_ZaiKb2SankiHikakuPlKosei.KomokuShikibetsuIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKb2SankiHikakuPlKosei.KomokuShikibetsuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KomokuShikibetsuID() As Integer
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiKb2SankiHikakuPlKosei.KomokuShikibetsuIDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKb2SankiHikakuPlKosei' にある列 'KomokuShikibetsuID' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKb2SankiHikakuPlKosei.KomokuShikibetsuIDColumn.ColumnName) = value
             End Set
         End Property
         
@@ -1052,6 +1089,18 @@ Partial Public Class CZaiKb2SankiHikakuPlKoseiData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetZenkiHiZogenGakuNull()
             Me(Me.tableC_ZaiKb2SankiHikakuPlKosei.ZenkiHiZogenGakuColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKomokuShikibetsuIDNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKb2SankiHikakuPlKosei.KomokuShikibetsuIDColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKomokuShikibetsuIDNull()
+            Me(Me.tableC_ZaiKb2SankiHikakuPlKosei.KomokuShikibetsuIDColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

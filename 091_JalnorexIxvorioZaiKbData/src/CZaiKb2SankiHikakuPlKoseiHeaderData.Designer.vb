@@ -395,7 +395,7 @@ Partial Public Class CZaiKb2SankiHikakuPlKoseiHeaderData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiKb2SankiHikakuPlKoseiHeaderRow(ByVal HyojiJigyoNendoFrom As String, ByVal HyojiJigyoNendoTo As String, ByVal HyojiHeaderZenzenki As String, ByVal HyojiHeaderZenki As String, ByVal HyojiHeaderToki As String) As C_ZaiKb2SankiHikakuPlKoseiHeaderRow
+        Public Overloads Function AddC_ZaiKb2SankiHikakuPlKoseiHeaderRow(ByVal HyojiJigyoNendoFrom As Integer, ByVal HyojiJigyoNendoTo As Integer, ByVal HyojiHeaderZenzenki As String, ByVal HyojiHeaderZenki As String, ByVal HyojiHeaderToki As String) As C_ZaiKb2SankiHikakuPlKoseiHeaderRow
             Dim rowC_ZaiKb2SankiHikakuPlKoseiHeaderRow As C_ZaiKb2SankiHikakuPlKoseiHeaderRow = CType(Me.NewRow,C_ZaiKb2SankiHikakuPlKoseiHeaderRow)
             Dim columnValuesArray() As Object = New Object() {HyojiJigyoNendoFrom, HyojiJigyoNendoTo, HyojiHeaderZenzenki, HyojiHeaderZenki, HyojiHeaderToki}
             rowC_ZaiKb2SankiHikakuPlKoseiHeaderRow.ItemArray = columnValuesArray
@@ -430,9 +430,9 @@ Partial Public Class CZaiKb2SankiHikakuPlKoseiHeaderData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnHyojiJigyoNendoFrom = New Global.System.Data.DataColumn("HyojiJigyoNendoFrom", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnHyojiJigyoNendoFrom = New Global.System.Data.DataColumn("HyojiJigyoNendoFrom", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHyojiJigyoNendoFrom)
-            Me.columnHyojiJigyoNendoTo = New Global.System.Data.DataColumn("HyojiJigyoNendoTo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnHyojiJigyoNendoTo = New Global.System.Data.DataColumn("HyojiJigyoNendoTo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHyojiJigyoNendoTo)
             Me.columnHyojiHeaderZenzenki = New Global.System.Data.DataColumn("HyojiHeaderZenzenki", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHyojiHeaderZenzenki)
@@ -591,10 +591,10 @@ Partial Public Class CZaiKb2SankiHikakuPlKoseiHeaderData
             End Set
         End Property
         
-        Public Property HyojiJigyoNendoFrom() As String
+        Public Property HyojiJigyoNendoFrom() As Integer
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKb2SankiHikakuPlKoseiHeader.HyojiJigyoNendoFromColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiKb2SankiHikakuPlKoseiHeader.HyojiJigyoNendoFromColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKb2SankiHikakuPlKoseiHeader' にある列 'HyojiJigyoNendoFrom' の値は DBNull です。", e)
                 End Try
@@ -615,10 +615,10 @@ Partial Public Class CZaiKb2SankiHikakuPlKoseiHeaderData
             End Set
         End Property
         
-        Public Property HyojiJigyoNendoTo() As String
+        Public Property HyojiJigyoNendoTo() As Integer
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKb2SankiHikakuPlKoseiHeader.HyojiJigyoNendoToColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiKb2SankiHikakuPlKoseiHeader.HyojiJigyoNendoToColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKb2SankiHikakuPlKoseiHeader' にある列 'HyojiJigyoNendoTo' の値は DBNull です。", e)
                 End Try

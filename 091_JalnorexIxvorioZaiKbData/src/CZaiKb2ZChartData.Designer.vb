@@ -297,6 +297,8 @@ Partial Public Class CZaiKb2ZChartData
         
         Private columnKingaku12 As Global.System.Data.DataColumn
         
+        Private columnKomokuShikibetsuID As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -429,6 +431,14 @@ Partial Public Class CZaiKb2ZChartData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KomokuShikibetsuIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKomokuShikibetsuID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -465,9 +475,9 @@ Partial Public Class CZaiKb2ZChartData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiKb2ZChartRow(ByVal Kingaku1 As Decimal, ByVal Kingaku2 As Decimal, ByVal Kingaku3 As Decimal, ByVal Kingaku4 As Decimal, ByVal Kingaku5 As Decimal, ByVal Kingaku6 As Decimal, ByVal Kingaku7 As Decimal, ByVal Kingaku8 As Decimal, ByVal Kingaku9 As Decimal, ByVal Kingaku10 As Decimal, ByVal Kingaku11 As Decimal, ByVal Kingaku12 As Decimal) As C_ZaiKb2ZChartRow
+        Public Overloads Function AddC_ZaiKb2ZChartRow(ByVal Kingaku1 As Decimal, ByVal Kingaku2 As Decimal, ByVal Kingaku3 As Decimal, ByVal Kingaku4 As Decimal, ByVal Kingaku5 As Decimal, ByVal Kingaku6 As Decimal, ByVal Kingaku7 As Decimal, ByVal Kingaku8 As Decimal, ByVal Kingaku9 As Decimal, ByVal Kingaku10 As Decimal, ByVal Kingaku11 As Decimal, ByVal Kingaku12 As Decimal, ByVal KomokuShikibetsuID As Integer) As C_ZaiKb2ZChartRow
             Dim rowC_ZaiKb2ZChartRow As C_ZaiKb2ZChartRow = CType(Me.NewRow,C_ZaiKb2ZChartRow)
-            Dim columnValuesArray() As Object = New Object() {Kingaku1, Kingaku2, Kingaku3, Kingaku4, Kingaku5, Kingaku6, Kingaku7, Kingaku8, Kingaku9, Kingaku10, Kingaku11, Kingaku12}
+            Dim columnValuesArray() As Object = New Object() {Kingaku1, Kingaku2, Kingaku3, Kingaku4, Kingaku5, Kingaku6, Kingaku7, Kingaku8, Kingaku9, Kingaku10, Kingaku11, Kingaku12, KomokuShikibetsuID}
             rowC_ZaiKb2ZChartRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowC_ZaiKb2ZChartRow)
             Return rowC_ZaiKb2ZChartRow
@@ -502,6 +512,7 @@ Partial Public Class CZaiKb2ZChartData
             Me.columnKingaku10 = MyBase.Columns("Kingaku10")
             Me.columnKingaku11 = MyBase.Columns("Kingaku11")
             Me.columnKingaku12 = MyBase.Columns("Kingaku12")
+            Me.columnKomokuShikibetsuID = MyBase.Columns("KomokuShikibetsuID")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -531,6 +542,8 @@ Partial Public Class CZaiKb2ZChartData
             MyBase.Columns.Add(Me.columnKingaku11)
             Me.columnKingaku12 = New Global.System.Data.DataColumn("Kingaku12", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKingaku12)
+            Me.columnKomokuShikibetsuID = New Global.System.Data.DataColumn("KomokuShikibetsuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKomokuShikibetsuID)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -961,6 +974,30 @@ Partial Public Class CZaiKb2ZChartData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKomokuShikibetsuID() As Object
+            Get
+                Return Me(Me.tableC_ZaiKb2ZChart.KomokuShikibetsuIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiKb2ZChart.KomokuShikibetsuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KomokuShikibetsuID() As Integer
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiKb2ZChart.KomokuShikibetsuIDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKb2ZChart' にある列 'KomokuShikibetsuID' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKb2ZChart.KomokuShikibetsuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsKingaku1Null() As Boolean
             Return Me.IsNull(Me.tableC_ZaiKb2ZChart.Kingaku1Column.ColumnName)
         End Function
@@ -1101,6 +1138,18 @@ Partial Public Class CZaiKb2ZChartData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetKingaku12Null()
             Me(Me.tableC_ZaiKb2ZChart.Kingaku12Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKomokuShikibetsuIDNull() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiKb2ZChart.KomokuShikibetsuIDColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKomokuShikibetsuIDNull()
+            Me(Me.tableC_ZaiKb2ZChart.KomokuShikibetsuIDColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
     End Class
     

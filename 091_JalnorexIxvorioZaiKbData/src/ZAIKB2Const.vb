@@ -17,6 +17,16 @@ Public Class ZaiKb2Const
     Seizogenka
     Zinkenhi
     Settaikousaihi
+    ' the names the graph callers (055, 038) use, by their output-style flag and comment
+    UriageRieki = Uriagesourieki
+    Hankanhi = HanbaihiOyobiIppankanrihi
+    KeieiRieki = Keizyorieki
+    ShiireDaka = Shiiredaga
+    SeizouGenka = Seizogenka
+    JinkenhiGroup = Zinkenhi
+    Jinkenhi = Zinkenhi
+    SettaiKosaihi = Settaikousaihi
+    SettaiKoutsuhi = Settaikousaihi
   End Enum
   Public Const ErrSystemEnd As String = "システム全終了時の処理でエラーが発生しました。"
   ''' <summary>

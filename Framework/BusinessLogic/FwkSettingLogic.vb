@@ -173,10 +173,14 @@ Namespace Jalnorex.Ixvorio.Framework.BusinessLogic
             Return New ExclusionResultData With {.CheckResult = True}
         End Function
 
-        ''' <summary>他に排他がないか確かめる（登録はしない）。CheckResult は他に排他がないとき True</summary>
+        ''' <summary>
+        ''' このキーの排他が登録されているか確かめる（登録はしない）。呼び出した画面自身の排他も数え、
+        ''' CheckResult は登録が 1 件もないとき True。画面は False（登録あり）のとき自分の排他を解除し、
+        ''' IsValidExclusion は Not CheckResult を「登録済み」と読む。
+        ''' </summary>
         Public Function ExclusionCheck(ByVal userContext As UserContextData, ByVal param As ExclusionResultData.ExclusionParameters, ByVal level As ExclusionResultData.ExclusionLevel, ByVal isRetry As Boolean) As ExclusionResultData
             Dim key As ExclusionResultData.ExclusionParameters = Complete(param, userContext)
-            Return New ExclusionResultData With {.CheckResult = New FwkExclusionDac().CountOthers(key, level) = 0}
+            Return New ExclusionResultData With {.CheckResult = New FwkExclusionDac().CountAll(key, level) = 0}
         End Function
 
         ''' <summary>排他キーの空の事務所・ユーザー・サブシステムをユーザーコンテキストで補う</summary>

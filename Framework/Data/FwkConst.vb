@@ -486,6 +486,7 @@ Namespace Jalnorex.Ixvorio.Framework.Data
             MRowSheetTemplateHelp = 40
             旧版 = 41
             楽READ = 42
+            [Sub] = 43
         End Enum
 
         ''' <summary>帳票に印字する商標の種類</summary>

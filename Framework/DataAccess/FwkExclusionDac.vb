@@ -14,13 +14,27 @@ Namespace Jalnorex.Ixvorio.Framework.DataAccess
         ''' 詳細機能ID を指定したときは同じ詳細機能ID のものだけ数える。
         ''' </summary>
         Public Function CountOthers(ByVal param As ExclusionResultData.ExclusionParameters, ByVal level As ExclusionResultData.ExclusionLevel) As Integer
+            Return CountRegistrations(param, level, True)
+        End Function
+
+        ''' <summary>
+        ''' CountOthers の条件で、呼び出した画面自身の排他（同じ GUID・ユーザー）も含めて数える。
+        ''' </summary>
+        Public Function CountAll(ByVal param As ExclusionResultData.ExclusionParameters, ByVal level As ExclusionResultData.ExclusionLevel) As Integer
+            Return CountRegistrations(param, level, False)
+        End Function
+
+        Private Function CountRegistrations(ByVal param As ExclusionResultData.ExclusionParameters, ByVal level As ExclusionResultData.ExclusionLevel, ByVal othersOnly As Boolean) As Integer
             Dim params As New ParameterCollection
-            params.Add("@ExclusionGuid", If(param.ExclusionGuid, String.Empty))
             params.Add("@JimushoID", param.JimushoID)
-            params.Add("@UserID", param.UserID)
             params.Add("@SubSystemID", param.SubSystemID)
             Dim sql As New System.Text.StringBuilder
-            sql.Append("SELECT COUNT(*) FROM T_FwkExclusion WHERE NOT (ExclusionGuid = @ExclusionGuid AND UserID = @UserID) AND JimushoID = @JimushoID AND SubSystemID = @SubSystemID")
+            sql.Append("SELECT COUNT(*) FROM T_FwkExclusion WHERE JimushoID = @JimushoID AND SubSystemID = @SubSystemID")
+            If othersOnly Then
+                sql.Append(" AND NOT (ExclusionGuid = @ExclusionGuid AND UserID = @UserID)")
+                params.Add("@ExclusionGuid", If(param.ExclusionGuid, String.Empty))
+                params.Add("@UserID", param.UserID)
+            End If
             If level <> ExclusionResultData.ExclusionLevel.SystemLevel Then
                 sql.Append(" AND NaibuID = @NaibuID")
                 params.Add("@NaibuID", param.NaibuID)

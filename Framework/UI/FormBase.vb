@@ -101,6 +101,30 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Return UIUtil.ShowErrorMessage(message, buttons, icon, writeLog)
         End Function
 
+        ''' <summary>情報メッセージを表示します(UIUtil.ShowInfomationMessage)</summary>
+        Protected Function ShowInfomationMessage(ByVal message As String,
+                                                 Optional ByVal buttons As MessageBoxButtons = MessageBoxButtons.OK,
+                                                 Optional ByVal icon As MessageBoxIcon = MessageBoxIcon.Information,
+                                                 Optional ByVal writeLog As Boolean = False) As DialogResult
+            Return UIUtil.ShowInfomationMessage(message, buttons, icon, writeLog)
+        End Function
+
+        ''' <summary>例外の警告メッセージを表示します(UIUtil.ShowWarningMessage)</summary>
+        Protected Function ShowWarningMessage(ByVal message As String, ByVal ex As Exception,
+                                              Optional ByVal buttons As MessageBoxButtons = MessageBoxButtons.OK,
+                                              Optional ByVal icon As MessageBoxIcon = MessageBoxIcon.Warning,
+                                              Optional ByVal writeLog As Boolean = True) As DialogResult
+            Return UIUtil.ShowWarningMessage(message, ex, buttons, icon, writeLog)
+        End Function
+
+        ''' <summary>警告メッセージを表示します(UIUtil.ShowWarningMessage)</summary>
+        Protected Function ShowWarningMessage(ByVal message As String,
+                                              Optional ByVal buttons As MessageBoxButtons = MessageBoxButtons.OK,
+                                              Optional ByVal icon As MessageBoxIcon = MessageBoxIcon.Warning,
+                                              Optional ByVal writeLog As Boolean = False) As DialogResult
+            Return UIUtil.ShowWarningMessage(message, buttons, icon, writeLog)
+        End Function
+
         ''' <summary>デザイナー上で表示されているか(実行時に生成された画面では False)</summary>
         Public Function BaseDesignMode() As Boolean
             If Me.DesignMode Then Return True
@@ -121,7 +145,22 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Public Overridable Sub ChildFormClosed(ByVal ChildFormName As String)
         End Sub
 
+        ''' <summary>利用者の拡大(文字の大きさ・自動倍率)の対象になる画面か(設定値として保持します)</summary>
+        <DefaultValue(False), Category("Jalnorex")>
+        Public Property IsExpansion As Boolean
+
+        Private m_DesignSize As Size = Size.Empty
+
+        ''' <summary>設計時の画面の大きさ(拡大する前、ロードの前の大きさ)</summary>
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public ReadOnly Property DesignSize As Size
+            Get
+                Return If(m_DesignSize.IsEmpty, Me.Size, m_DesignSize)
+            End Get
+        End Property
+
         Protected Overrides Sub OnLoad(e As EventArgs)
+            If m_DesignSize.IsEmpty Then m_DesignSize = Me.Size
             If String.IsNullOrEmpty(FormID) Then FormID = Me.GetType().Name
             HookFunctionControls(Me)
             MyBase.OnLoad(e)

@@ -103,6 +103,16 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Return 0
         End Function
 
+        ''' <summary>拡大区分を設定 FontSize(区分 SystemInfo)としてプログラムの構成ファイルに保存します</summary>
+        Public Shared Sub SaveFontSize(ByVal expansionType As ExpansionType)
+            Dim config As System.Configuration.Configuration = System.Configuration.ConfigurationManager.OpenExeConfiguration(System.Configuration.ConfigurationUserLevel.None)
+            Dim settings As System.Configuration.KeyValueConfigurationCollection = config.AppSettings.Settings
+            settings.Remove("SystemInfo.FontSize")
+            settings.Add("SystemInfo.FontSize", CInt(expansionType).ToString())
+            config.Save(System.Configuration.ConfigurationSaveMode.Modified)
+            System.Configuration.ConfigurationManager.RefreshSection("appSettings")
+        End Sub
+
         ''' <summary>コントロールとその中身を拡大区分に合わせて拡大します(0 なら何もしません)</summary>
         Public Shared Sub FormExpansion(ByVal target As Control, ByVal userContext As Jalnorex.Ixvorio.Framework.Data.UserContextData, ByVal expansionType As Integer)
             If target Is Nothing OrElse expansionType <= 0 Then Return

@@ -13,6 +13,9 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Protected Friend WithEvents uclBaseHeader As JalnorexHeaderControl
         Protected Friend WithEvents uclBaseFunction As JalnorexFunctionControl
         Protected Friend WithEvents staMenu As JalnorexStatusBar
+        ''' <summary>メニュー番号の見出しと入力欄(画面の左下。番号で選ぶ画面が表示します)</summary>
+        Protected Friend WithEvents lblMenuNumber As JalnorexLabel
+        Protected Friend WithEvents txtMenuOder As JalnorexTextEditor
 
         Public Sub New()
             MyBase.New()
@@ -23,7 +26,16 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Me.uclBaseHeader = New JalnorexHeaderControl()
             Me.uclBaseFunction = New JalnorexFunctionControl()
             Me.staMenu = New JalnorexStatusBar()
+            Me.lblMenuNumber = New JalnorexLabel()
+            Me.txtMenuOder = New JalnorexTextEditor()
             Me.SuspendLayout()
+            Me.lblMenuNumber.Name = "lblMenuNumber"
+            Me.lblMenuNumber.Text = "メニュー番号"
+            Me.lblMenuNumber.SetBounds(12, 610, 90, 22)
+            Me.lblMenuNumber.Visible = False
+            Me.txtMenuOder.Name = "txtMenuOder"
+            Me.txtMenuOder.SetBounds(104, 610, 48, 22)
+            Me.txtMenuOder.Visible = False
             Me.uclBaseHeader.Dock = DockStyle.Top
             Me.uclBaseHeader.Name = "uclBaseHeader"
             Me.uclBaseHeader.Size = New Size(1016, 36)
@@ -40,6 +52,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Me.Controls.Add(Me.uclBaseFunction)
             Me.Controls.Add(Me.staMenu)
             Me.Controls.Add(Me.uclBaseHeader)
+            Me.Controls.Add(Me.lblMenuNumber)
+            Me.Controls.Add(Me.txtMenuOder)
             Me.Name = "MenuBase"
             Me.ResumeLayout(False)
         End Sub

@@ -105,6 +105,17 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         End Function
 
         ''' <summary>
+        ''' メッセージID のメッセージを、置換キーと値の組(最大3組、省略可)で表示します(ParamArray の形と同じです。
+        ''' 引数を省略して書く呼び出し元のため)
+        ''' </summary>
+        Public Shared Function ShowMessage(ByVal userContext As UserContextData, ByVal messageID As String,
+                                           Optional ByVal key1 As String = "", Optional ByVal value1 As String = "",
+                                           Optional ByVal key2 As String = "", Optional ByVal value2 As String = "",
+                                           Optional ByVal key3 As String = "", Optional ByVal value3 As String = "") As DialogResult
+            Return ShowMessage(userContext, messageID, New Object() {key1, value1, key2, value2, key3, value3})
+        End Function
+
+        ''' <summary>
         ''' メッセージID のメッセージを、「今後このメッセージを表示しない」のチェックボックス付きで表示します。
         ''' 押されたボタンとチェックの状態を返します。
         ''' </summary>
@@ -234,8 +245,12 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
         Public Shared Function ShowWarningMessage2(ByVal userContext As UserContextData, ByVal message As String,
                                                    Optional ByVal buttons As MessageBoxButtons = MessageBoxButtons.OK,
-                                                   Optional ByVal icon As MessageBoxIcon = MessageBoxIcon.Warning) As MessageDialogResult2
-            Return ToResult2(MessageBox.Show(If(message, ""), Caption, buttons, icon))
+                                                   Optional ByVal icon As MessageBoxIcon = MessageBoxIcon.Warning,
+                                                   Optional ByVal writeLog As Boolean = False,
+                                                   Optional ByVal size As OutputSize = OutputSize.Normal,
+                                                   Optional ByVal initFocus As MessageButtonInitFocus = MessageButtonInitFocus.Default,
+                                                   Optional ByVal topMost As Boolean = False) As MessageDialogResult2
+            Return ShowConfirmMessage2(userContext, message, buttons, icon, writeLog, size, initFocus, topMost)
         End Function
 
         ''' <summary>
@@ -267,6 +282,11 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Return sheet(mRow, column, row).Value
         End Function
 
+        ''' <summary>複数行シートのセル(レコード・列・行)に値を設定します</summary>
+        Public Shared Sub SetSheetValue(ByVal sheet As GrapeCity.Win.ElTabelle.MultiRowSheet, ByVal mRow As Integer, ByVal column As Integer, ByVal row As Integer, ByVal value As Object)
+            sheet(mRow, column, row).Value = value
+        End Sub
+
         ''' <summary>セルの値</summary>
         Public Shared Function GetCellValue(ByVal cell As GrapeCity.Win.ElTabelle.Cell) As Object
             Return If(cell Is Nothing, Nothing, cell.Value)
@@ -276,6 +296,11 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Public Shared Sub SetValue(ByVal combo As JalnorexComboEditor, ByVal value As Object, ByVal defaultValue As Object)
             combo.Value = If(value Is Nothing OrElse IsDBNull(value), defaultValue, value)
         End Sub
+
+        ''' <summary>選択入力欄で選ばれている値(SetValue の逆)</summary>
+        Public Shared Function GetValue(ByVal combo As JalnorexComboEditor) As Object
+            Return combo.Value
+        End Function
 
         Private Shared Function ToResult2(ByVal r As DialogResult) As MessageDialogResult2
             Select Case r
@@ -317,6 +342,15 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         ''' </summary>
         Public Shared Sub SetTaskBarID(ByVal target As Form, ByVal userContext As UserContextData, ByVal id As Object)
         End Sub
+
+        ''' <summary>ウィンドウ(ハンドル)にタスクバーで画面をまとめる ID を付けます(それのない環境では何もしません)</summary>
+        Public Shared Sub SetTaskBarID(ByVal handle As IntPtr, ByVal appUserModelID As String, ByVal id As Object)
+        End Sub
+
+        ''' <summary>タスクバーで画面をまとめる ID(サブシステム・バージョン・顧問先・過年度の別ごと)</summary>
+        Public Shared Function GetAppUserModelID(ByVal subSystemID As String, ByVal subSystemVersion As Object, ByVal naibuID As Integer, ByVal isKanendo As Boolean) As String
+            Return String.Format("Jalnorex.{0}.{1}.{2}{3}", subSystemID, subSystemVersion, naibuID, If(isKanendo, ".Kanendo", ""))
+        End Function
 
         ''' <summary>別の画面を共通の方法(FormController)で開きます</summary>
         ''' <param name="subSystemID">サブシステムID</param>

@@ -5,7 +5,7 @@ Namespace Jalnorex.Ixvorio.Framework.Library
     ''' </summary>
     Public NotInheritable Class DecimalUtil
 
-        Private Sub New()
+        Public Sub New()
         End Sub
 
         ''' <summary>既定の上限（13 桁）</summary>

@@ -87,7 +87,7 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
 
 #Region "Controls"
         Protected Friend WithEvents uclHeader As JalnorexHeaderControl
-        Protected Friend WithEvents uclFunction As JalnorexFunctionControl
+        Public WithEvents uclFunction As JalnorexFunctionControl
         Protected Friend WithEvents JalnorexStatusBar1 As JalnorexStatusBar
         Protected Friend WithEvents JalnorexPanel1 As JalnorexPanel
         Protected Friend WithEvents JalnorexPanel2 As JalnorexPanel
@@ -108,7 +108,7 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
         Protected Friend WithEvents lblPrint As JalnorexLabel
         Protected Friend WithEvents lblPrintColon As JalnorexLabel
         Protected Friend WithEvents optFormPrint As JalnorexRadioButton
-        Protected Friend WithEvents optPrintOut As JalnorexRadioButton
+        Public WithEvents optPrintOut As JalnorexRadioButton
         Protected Friend WithEvents lblDuplex As JalnorexLabel
         Protected Friend WithEvents lblDuplexColon As JalnorexLabel
         Protected Friend WithEvents optSimplex As JalnorexRadioButton
@@ -368,6 +368,18 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
         Protected WithEvents m_ReportListView As DataView
 
         ''' <summary>
+        ''' 設計時に GroupCode が決まっている画面は、その帳票一覧を派生画面のロード処理より前に読みます
+        ''' (一覧をまだ読んでいない場合。派生画面のロードは一覧を読み替えることができます)。
+        ''' </summary>
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            If Not Me.DesignMode AndAlso m_ReportList Is Nothing AndAlso Me.UserContext IsNot Nothing _
+                AndAlso GroupCode IsNot Nothing AndAlso GroupCode.Length > 0 Then
+                GetReportList(GroupCode)
+            End If
+            MyBase.OnLoad(e)
+        End Sub
+
+        ''' <summary>
         ''' 帳票グループコードの帳票一覧を読み、シートに並べる。
         ''' 帳票名は帳票定義体名、部数は「その他1」に1部、他の部数の列は0。
         ''' </summary>
@@ -483,6 +495,19 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
                 End If
             End Set
         End Property
+
+        ''' <summary>帳票一覧の編集クラス名 className の行に、提出用・控用・事務所控・重面・その他1・その他2 の部数を設定します(行がなければ何もしません)</summary>
+        Public Sub SetBusu(ByVal className As String, ByVal teishutsu As Integer, ByVal hikae As Integer, ByVal jimushoHikae As Integer,
+                           ByVal jumen As Integer, ByVal etc1 As Integer, ByVal etc2 As Integer)
+            Dim row As Integer = FindReportListRow(className)
+            If row < 0 Then Return
+            ReportListSheet(row, ColumnShurui.Teishutsu) = teishutsu
+            ReportListSheet(row, ColumnShurui.Hikae) = hikae
+            ReportListSheet(row, ColumnShurui.JimushoHikae) = jimushoHikae
+            ReportListSheet(row, ColumnShurui.Jumen) = jumen
+            ReportListSheet(row, ColumnShurui.Etc1) = etc1
+            ReportListSheet(row, ColumnShurui.Etc2) = etc2
+        End Sub
 
         Private Function FindReportListRow(ByVal className As String) As Integer
             For row As Integer = 0 To shtReportList.MaxRows - 1

@@ -105,6 +105,19 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Public Property DisabledForeColor As Color = Color.Empty
         Public Property TipInfo As TipInfo
         Public Property ImeSentenceMode As ImeSentenceMode
+        ''' <summary>入力欄で選んだ特例(インボイス特例)の内部ID(選んでいなければ Nothing)</summary>
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public Property NInvoiceTokureiNaibuID As Integer?
+
+        ''' <summary>高さを文字の大きさに合わせるか(False で設計時の高さのまま)</summary>
+        Public Property AutoHeight As Boolean
+            Get
+                Return Me.AutoSize
+            End Get
+            Set(value As Boolean)
+                Me.AutoSize = value
+            End Set
+        End Property
 
         ''' <summary>データベースの値(Nothing/DBNull は空文字)</summary>
         <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
@@ -273,7 +286,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Public Property DisplayFormat As NumberDisplayFormat
         ''' <summary>入力補助の電卓の設定</summary>
         Public ReadOnly Property DropDownCalculator As New GrapeCity.Win.Input.Calculator()
-        Public Shadows Property Format As NumberDisplayFormat
+        Public Shadows Property Format As NumberFormat
         Public Property Spin As GrapeCity.Win.Input.Spin
         Public Property TextMargins As Margins
         Public Property ClearAction As ClearAction
@@ -442,6 +455,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Public Property TextBoxStyle As TextBoxStyle
         Public Property ScrollBarMode As ScrollBarMode
         Public Property DescriptionAutoFit As Boolean = True
+        ''' <summary>データ元の項目の説明に使う列名(設定値として保持します)</summary>
+        Public Property DescriptionMember As String = ""
         Public Property DescriptionWidth As Integer
         Public Property ImageWidth As Integer
         Public Property ImageList As ImageList

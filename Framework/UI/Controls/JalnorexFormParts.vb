@@ -359,8 +359,13 @@ Namespace Jalnorex.Ixvorio.Framework.UI
     ''' <summary>
     ''' 処理中に表示する進捗ダイアログ
     ''' </summary>
-    Public Class JalnorexProgressDialog
+    ''' <summary>進捗を表示する画面(JalnorexProgressDialog などの基底)</summary>
+    Public Class JalnorexProgressForm
         Inherits System.Windows.Forms.Form
+    End Class
+
+    Public Class JalnorexProgressDialog
+        Inherits JalnorexProgressForm
 
         Private ReadOnly lblMessage As New Label()
         Private ReadOnly bar As New ProgressBar()
@@ -538,6 +543,10 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
         Public Function ShowDialog() As DialogResult
             Return m_Dialog.ShowDialog()
+        End Function
+
+        Public Function ShowDialog(ByVal owner As IWin32Window) As DialogResult
+            Return m_Dialog.ShowDialog(owner)
         End Function
 
         Public Sub Dispose() Implements IDisposable.Dispose

@@ -145,11 +145,19 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             c.BackColor = Color.MistyRose
         End Sub
 
+        ''' <summary>セルをエラー表示にし、エラーの見出しと内容をセルのエラー文字(複数行シートのセルのチップ)にします</summary>
+        Public Sub SetCellError(ByVal position As Object, ByVal errorCaption As String, ByVal errorText As String)
+            SetCellError(position)
+            Dim mc As MCell = TryCast(CellAt(position), MCell)
+            If mc IsNot Nothing Then mc.ErrorText = String.Join(Environment.NewLine, New String() {errorCaption, errorText}.Where(Function(s) Not String.IsNullOrEmpty(s)))
+        End Sub
+
         Public Sub ClearCellError(ByVal position As Object)
             Dim k As String = KeyOf(position)
             If Not m_Errors.Remove(k) Then Return
             Dim c As Cell = CellAt(position)
             If c IsNot Nothing Then c.BackColor = m_ErrorColors(k)
+            If TypeOf c Is MCell Then DirectCast(c, MCell).ErrorText = Nothing
         End Sub
 
         Public Function IsCellError(ByVal position As Object) As Boolean
@@ -442,6 +450,20 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             End Set
         End Property
 
+        ''' <summary>アクティブセル(CellPosition)の値</summary>
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public Property CellValue As Object
+            Get
+                Return ActiveCell.Value
+            End Get
+            Set(value As Object)
+                ActiveCell.Value = value
+            End Set
+        End Property
+
+        ''' <summary>データ元の列名を見出しに表示するか(設定値として保持します。見出しは設定されたものを表示します)</summary>
+        Public Property DataShowHeadings As Boolean = True
+
         ''' <summary>アクティブセルのエディタ</summary>
         <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
         Public Property CellEditor As Object
@@ -481,8 +503,42 @@ Namespace Jalnorex.Ixvorio.Framework.UI
     End Class
 
     ''' <summary>セル結合のある一覧シート</summary>
+    ''' <summary>一覧の編集の種類(EditType に設定します): READ_ONLY は読み取り専用、NORMAL は通常の編集</summary>
+    Public Enum TypeEdit
+        NORMAL = GrapeCity.Win.ElTabelle.EditType.Normal
+        READ_ONLY = GrapeCity.Win.ElTabelle.EditType.ReadOnly
+    End Enum
+
     Public Class JalnorexMergeSheet
         Inherits JalnorexSheetEx
+
+        Private m_LevelColumn As Integer
+        Private m_NameStartColumn As Integer
+        Private m_MaxLevel As Integer
+        Private m_NameColumnCount As Integer
+
+        ''' <summary>
+        ''' 階層の名称を結合して表示するための列を設定します(階層の列、名称の最初の列、最大の階層、名称の列の数)
+        ''' </summary>
+        Public Sub SetParam(ByVal levelColumn As Integer, ByVal nameStartColumn As Integer, ByVal maxLevel As Integer, ByVal nameColumnCount As Integer)
+            m_LevelColumn = levelColumn : m_NameStartColumn = nameStartColumn : m_MaxLevel = maxLevel : m_NameColumnCount = nameColumnCount
+        End Sub
+
+        ''' <summary>
+        ''' アクティブな行の名称のセルを、その行の階層 L(空は 0)に合わせて結合し直します:
+        ''' 名称の最初の列 + 最大の階層 - L の列から、名称の最後の列(最初の列 + 列の数)までです。
+        ''' </summary>
+        Public Sub SetCellMerge()
+            Dim row As Integer = ActivePosition.Row
+            If row < 0 OrElse row >= MaxRows Then Return
+            Dim level As Integer
+            Integer.TryParse(Convert.ToString(Me(m_LevelColumn, row).Value), level)
+            level = Math.Max(0, Math.Min(m_MaxLevel, level))
+            Dim lastColumn As Integer = m_NameStartColumn + m_NameColumnCount
+            UnMerge(New Range(m_NameStartColumn, row, lastColumn, row))
+            Merge(New Range(m_NameStartColumn + m_MaxLevel - level, row, lastColumn, row))
+        End Sub
+
     End Class
 
     ''' <summary>Enter/Tab キーでのセル・コントロール間の移動</summary>
@@ -635,8 +691,34 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         End Function
 
         ''' <summary>全セルの値と書式を消します</summary>
-        Public Sub Clear()
+        Public Overloads Sub Clear()
             ClearCells()
+        End Sub
+
+        ''' <summary>一覧の内容が変更されたか(利用者がセルの値を変えると True。呼び出し側も設定します)</summary>
+        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
+        Public Property Modified As Boolean
+
+        Private Sub JalnorexMultiRowSheetEx_CellValueChanged(sender As Object, e As MCellValueChangedEventArgs) Handles Me.CellValueChanged
+            Modified = True
+        End Sub
+
+        ''' <summary>編集中のセルを確定し、全件の値を一覧のデータ元へ書き戻します(データ元がなければ確定のみ)</summary>
+        Public Sub UpdateData()
+            KeyAction(MKeyAction.EndEdit)
+            For m As Integer = 0 To MaxMRows - 1
+                UpdateMRowToDataSet(m)
+            Next
+        End Sub
+
+        ''' <summary>選択をすべて解除します</summary>
+        Public Sub UIClearAllSelection()
+            ClearViewSelection()
+        End Sub
+
+        ''' <summary>範囲のセルを選択に加えます</summary>
+        Public Sub UIReSelection(ByVal range As MRange)
+            SelectRange(range)
         End Sub
 
         ''' <summary>マウスがセル上にあるときのカーソル(Nothing で既定)</summary>

@@ -50,6 +50,10 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Public Event SF10KeyDown()
         Public Event SF11KeyDown()
         Public Event SF12KeyDown()
+        ''' <summary>画面の[前へ]でこのページから前のページへ移る前に発生します(PageBeforeSelect の前)</summary>
+        Public Event Click_btnBaseMovePrevious()
+        ''' <summary>画面の[次へ]でこのページから次のページへ移る前に発生します(PageBeforeSelect の前)</summary>
+        Public Event Click_btnBaseMoveNext()
 
         Protected Friend WithEvents btnAffirmation As JalnorexButton
 
@@ -111,6 +115,14 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                 Case "SF11" : RaiseEvent SF11KeyDown()
                 Case "SF12" : RaiseEvent SF12KeyDown()
             End Select
+        End Sub
+
+        Friend Sub RaiseMovePrevious()
+            RaiseEvent Click_btnBaseMovePrevious()
+        End Sub
+
+        Friend Sub RaiseMoveNext()
+            RaiseEvent Click_btnBaseMoveNext()
         End Sub
 
         Friend Sub DoAfterSelect()
@@ -191,6 +203,9 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Protected Friend WithEvents treBase As JalnorexTree
         Protected Friend WithEvents chkBaseMoveItem As JalnorexCheckEditor
         Protected Friend WithEvents JalnorexGroupBox1 As JalnorexGroupBox
+        Protected Friend WithEvents pnlBaseMove As JalnorexPanel
+        Protected Friend WithEvents btnBaseMovePrevious As JalnorexButton
+        Protected Friend WithEvents btnBaseMoveNext As JalnorexButton
 
         Private ReadOnly m_PageNames As New Dictionary(Of String, String)()
         Private ReadOnly m_Pages As New Dictionary(Of String, TreePageBase2)()
@@ -208,8 +223,14 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             chkBaseMoveItem = New JalnorexCheckEditor() With {.Name = "chkBaseMoveItem", .Dock = DockStyle.Bottom, .Text = "確認で次の項目へ移動", .Checked = True}
             JalnorexGroupBox1 = New JalnorexGroupBox() With {.Name = "JalnorexGroupBox1"}
             uclBaseFunction.F12KeyText = "終了"
+            pnlBaseMove = New JalnorexPanel() With {.Name = "pnlBaseMove", .Dock = DockStyle.Bottom, .Height = 30}
+            btnBaseMovePrevious = New JalnorexButton() With {.Name = "btnBaseMovePrevious", .Text = "前へ", .Location = New Point(20, 4), .Size = New Size(48, 23), .TabStop = False}
+            btnBaseMoveNext = New JalnorexButton() With {.Name = "btnBaseMoveNext", .Text = "次へ", .Location = New Point(72, 4), .Size = New Size(48, 23), .TabStop = False}
+            pnlBaseMove.Controls.Add(btnBaseMovePrevious)
+            pnlBaseMove.Controls.Add(btnBaseMoveNext)
             pnlBaseTree.Controls.Add(treBase)
             pnlBaseTree.Controls.Add(chkBaseMoveItem)
+            pnlBaseTree.Controls.Add(pnlBaseMove)
             Me.Controls.Add(pnlBaseFixedArea)
             Me.Controls.Add(pnlBaseTree)
             Me.Controls.Add(uclBaseFunction)
@@ -326,6 +347,19 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
         ''' <summary>ツリーのチェック状態を保つか(設定値として保持します)</summary>
         Public Property KeepCheckState As Boolean
+
+        ''' <summary>同時に生成しておくページの数(設定値として保持します。ページは CreateInstance ですべて生成します)</summary>
+        Public Property MaxInstancePage As Integer
+
+        Private Sub btnBaseMovePrevious_Click(sender As Object, e As EventArgs) Handles btnBaseMovePrevious.Click
+            If m_CurrentPage IsNot Nothing Then m_CurrentPage.RaiseMovePrevious()
+            MovePrevious()
+        End Sub
+
+        Private Sub btnBaseMoveNext_Click(sender As Object, e As EventArgs) Handles btnBaseMoveNext.Click
+            If m_CurrentPage IsNot Nothing Then m_CurrentPage.RaiseMoveNext()
+            MoveNext()
+        End Sub
 
         ''' <summary>前のページの節を選びます</summary>
         Public Sub MovePrevious()

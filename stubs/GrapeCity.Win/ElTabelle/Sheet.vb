@@ -43,6 +43,9 @@ Namespace GrapeCity.Win.ElTabelle
         Protected MustOverride Function GridRowCount() As Integer
         ''' <summary>Number of columns of the view</summary>
         Protected MustOverride Function GridColumnCount() As Integer
+        Friend Function ColumnCount() As Integer
+            Return GridColumnCount()
+        End Function
         Protected MustOverride Function CreateCell() As Cell
         Protected Overridable Function ColumnCaption(ByVal column As Integer) As String
             Return Nothing
@@ -619,7 +622,7 @@ Namespace GrapeCity.Win.ElTabelle
 
         Public Sub New()
             MyBase.New()
-            ColumnHeaders = New HeaderArea() With {.Owner = Me}
+            ColumnHeaders = New HeaderArea() With {.Owner = Me, .IsColumnHeaders = True}
             RowHeaders = New HeaderArea() With {.Owner = Me}
             AddHandler View.RowHeaderMouseClick, Sub(s, e) RowHeaders.OnHeaderClick(New ClickEventArgs(New Position(-1, e.RowIndex)))
             AddHandler View.ColumnHeaderMouseClick, Sub(s, e) ColumnHeaders.OnHeaderClick(New ClickEventArgs(New Position(e.ColumnIndex, -1)))
@@ -884,6 +887,11 @@ Namespace GrapeCity.Win.ElTabelle
             Return SelectedViewCells().Select(Function(p) New Range(p.X, p.Y, p.X, p.Y)).ToArray()
         End Function
 
+        ''' <summary>Rectangle of a range (the region is always the cells area here)</summary>
+        Public Function RangeToRectangle(ByVal range As Range, ByVal region As SheetRegion) As Rectangle
+            Return RangeToRectangle(range)
+        End Function
+
         ''' <summary>Does what a key would do</summary>
         Public Sub KeyAction(ByVal action As KeyAction)
             Select Case action
@@ -926,7 +934,7 @@ Namespace GrapeCity.Win.ElTabelle
 
         ''' <summary>Copies the range's cells to the block starting at the destination: values, and with
         ''' All / ValueAttributesAndLayout also editor, colours, lock and alignment</summary>
-        Public Sub Copy(ByVal source As Range, ByVal destination As Position, ByVal mode As DataTransferMode)
+        Public Sub Copy(ByVal source As Range, ByVal destination As Position, Optional ByVal mode As DataTransferMode = DataTransferMode.Data)
             Dim withStyle As Boolean = (mode = DataTransferMode.All OrElse mode = DataTransferMode.ValueAttributesAndLayout)
             Dim values As New List(Of Tuple(Of Integer, Integer, Cell))()
             For r As Integer = source.TopRow To Math.Min(source.BottomRow, m_MaxRows - 1)
@@ -975,7 +983,7 @@ Namespace GrapeCity.Win.ElTabelle
         End Sub
 
         ''' <summary>The selected blocks (each selected cell as a block; the active cell if none)</summary>
-        Public Function GetBlocks(ByVal type As BlocksType) As Range()
+        Public Function GetBlocks(Optional ByVal type As BlocksType = BlocksType.All) As Range()
             Dim blocks As Range() = GetSelectionRanges()
             If blocks.Length = 0 AndAlso m_MaxRows > 0 AndAlso m_MaxColumns > 0 Then
                 Dim p As Position = ActivePosition
@@ -1017,7 +1025,13 @@ Namespace GrapeCity.Win.ElTabelle
         End Sub
 
         Protected Overrides Sub OnEditEnded(row As Integer, column As Integer)
-            RaiseEvent LeaveEdit(Me, New LeaveEditEventArgs() With {.Position = New Position(column, row)})
+            Dim e As New LeaveEditEventArgs() With {.Position = New Position(column, row)}
+            RaiseEvent LeaveEdit(Me, e)
+            If e.NewPositionSet Then
+                ' a handler chose the cell to go to after the edit
+                Dim redirect As Position = e.NewPosition
+                If Me.IsHandleCreated Then Me.BeginInvoke(New Action(Sub() ActivePosition = redirect)) Else ActivePosition = redirect
+            End If
         End Sub
 
         Protected Overrides Function OnEditBeginning(row As Integer, column As Integer) As Boolean
@@ -1149,23 +1163,23 @@ Namespace GrapeCity.Win.ElTabelle
         Public Property DisabledBackColor As Color = SystemColors.Control
 
         ''' <summary>Template cell (its editor and style are those of every record's cell there)</summary>
-        Default Public ReadOnly Property Item(ByVal column As Integer, ByVal row As Integer) As Cell
+        Default Public ReadOnly Property Item(ByVal column As Integer, ByVal row As Integer) As TCell
             Get
                 Dim k As Long = (CLng(row) << 20) Or column
                 Dim c As Cell = Nothing
                 If Not m_Cells.TryGetValue(k, c) Then
-                    c = New MCell() With {.GridRow = row, .GridColumn = column}
+                    c = New TCell() With {.GridRow = row, .GridColumn = column}
                     c.Editor = New Editors.TextEditor()
                     m_Cells(k) = c
                     If column >= m_MaxColumns Then m_MaxColumns = column + 1
                     If row >= MaxRows Then MaxRows = row + 1
                 End If
                 c.Key = GetKey(column, row)
-                Return c
+                Return DirectCast(c, TCell)
             End Get
         End Property
 
-        Default Public ReadOnly Property Item(ByVal key As String) As Cell
+        Default Public ReadOnly Property Item(ByVal key As String) As TCell
             Get
                 Dim p As Point = GetIndex(key)
                 Return Item(p.X, p.Y)
@@ -1212,8 +1226,9 @@ Namespace GrapeCity.Win.ElTabelle
                 target.m_Keys(kv.Key) = kv.Value
             Next
             For Each kv As KeyValuePair(Of Long, Cell) In m_Cells
-                Dim c As New MCell() With {.GridRow = kv.Value.GridRow, .GridColumn = kv.Value.GridColumn}
+                Dim c As New TCell() With {.GridRow = kv.Value.GridRow, .GridColumn = kv.Value.GridColumn}
                 Dim ed As ICloneable = TryCast(kv.Value.Editor, ICloneable)
+                c.Caption = TryCast(kv.Value, TCell)?.Caption
                 c.Editor = If(ed Is Nothing, kv.Value.Editor, ed.Clone())
                 c.BackColor = kv.Value.BackColor : c.ForeColor = kv.Value.ForeColor : c.Lock = kv.Value.Lock
                 target.m_Cells(kv.Key) = c
@@ -1272,6 +1287,74 @@ Namespace GrapeCity.Win.ElTabelle
         Public Function GetRowHeight(ByVal row As Integer) As Integer
             Return m_Sheet.Rows(m_Index * m_Sheet.RowsPerMRowCount + row).Height
         End Function
+        ''' <summary>Sets the height of one row of the record (0 hides it)</summary>
+        Public Sub SetRowHeight(ByVal row As Integer, ByVal height As Integer)
+            SetRowHeight(row, 1, height)
+        End Sub
+        ''' <summary>Every cell of the record (column, row within the record)</summary>
+        Private Iterator Function Cells() As IEnumerable(Of MCell)
+            For r As Integer = 0 To m_Sheet.RowsPerMRowCount - 1
+                For c As Integer = 0 To m_Sheet.MaxColumns - 1
+                    Yield Item(c, r)
+                Next
+            Next
+        End Function
+        ''' <summary>Whether the record's rows are hidden</summary>
+        Public Property Hidden As Boolean
+            Get
+                Return Enumerable.Range(0, m_Sheet.RowsPerMRowCount).All(Function(r) m_Sheet.Rows(m_Index * m_Sheet.RowsPerMRowCount + r).Hidden)
+            End Get
+            Set(value As Boolean)
+                For r As Integer = 0 To m_Sheet.RowsPerMRowCount - 1
+                    m_Sheet.Rows(m_Index * m_Sheet.RowsPerMRowCount + r).Hidden = value
+                Next
+            End Set
+        End Property
+        ''' <summary>Back colour of the record's cells (that of its first cell)</summary>
+        Public Property BackColor As Color
+            Get
+                Return Item(0, 0).BackColor
+            End Get
+            Set(value As Color)
+                For Each c As MCell In Cells()
+                    c.BackColor = value
+                Next
+            End Set
+        End Property
+        ''' <summary>Whether the record's cells are enabled (all of them)</summary>
+        Public Property Enabled As Boolean
+            Get
+                Return Cells().All(Function(c) c.Enabled)
+            End Get
+            Set(value As Boolean)
+                For Each c As MCell In Cells()
+                    c.Enabled = value
+                Next
+            End Set
+        End Property
+        ''' <summary>Whether a cell of the record can become the active cell</summary>
+        Public Property CanActivate As Boolean
+            Get
+                Return Cells().Any(Function(c) c.CanActivate AndAlso c.Enabled)
+            End Get
+            Set(value As Boolean)
+                For Each c As MCell In Cells()
+                    c.CanActivate = value
+                Next
+            End Set
+        End Property
+        ''' <summary>Clears the values of the record's cells</summary>
+        Public Sub Clear(ByVal mode As DataTransferMode)
+            m_Sheet.Clear(New MRange(m_Index, 0, 0, m_Index, m_Sheet.MaxColumns - 1, m_Sheet.RowsPerMRowCount - 1))
+        End Sub
+        ''' <summary>Sets the height of count rows of the record from row (0 hides them; rows past the record's last are left alone)</summary>
+        Public Sub SetRowHeight(ByVal row As Integer, ByVal count As Integer, ByVal height As Integer)
+            For r As Integer = Math.Max(0, row) To Math.Min(row + count, m_Sheet.RowsPerMRowCount) - 1
+                Dim line As Row = m_Sheet.Rows(m_Index * m_Sheet.RowsPerMRowCount + r)
+                If height > 0 Then line.Height = height
+                line.Hidden = (height <= 0)
+            Next
+        End Sub
     End Class
 
     Public Class MRowCollection
@@ -1315,7 +1398,7 @@ Namespace GrapeCity.Win.ElTabelle
 
         Public Sub New()
             MyBase.New()
-            ColumnHeaders = New HeaderArea() With {.Owner = Me}
+            ColumnHeaders = New HeaderArea() With {.Owner = Me, .IsColumnHeaders = True}
             RowHeaders = New HeaderArea() With {.Owner = Me}
             RowFooters = New HeaderArea() With {.Owner = Me}
             MRows = New MRowCollection(Me)
@@ -1366,6 +1449,16 @@ Namespace GrapeCity.Win.ElTabelle
                 If m >= m_MaxMRows Then Continue For
                 Item(m, destination.Column + v.Item3, destination.Row + v.Item2).Value = v.Item4
             Next
+            RefreshView()
+        End Sub
+
+        ''' <summary>Inserts an empty record before a record: the records from it move down and MaxMRows grows by one.
+        ''' (The flag the callers pass is not read by the stand-in.)</summary>
+        Public Sub InsertMRow(ByVal mRow As Integer, Optional ByVal flag As Boolean = False)
+            If mRow < 0 OrElse mRow > m_MaxMRows Then Return
+            InsertViewRows(mRow * RowsPerMRow, RowsPerMRow)
+            m_MaxMRows += 1
+            ApplyLayout()
             RefreshView()
         End Sub
 
@@ -1454,6 +1547,15 @@ Namespace GrapeCity.Win.ElTabelle
 
         Private Function ToMPosition(ByVal viewRow As Integer, ByVal column As Integer) As MPosition
             Return New MPosition(viewRow \ RowsPerMRow, column, viewRow Mod RowsPerMRow)
+        End Function
+
+        ''' <summary>Area under a point; the cell there (record, column, row) in range</summary>
+        Public Function HitTest(ByVal p As Point, ByRef range As MRange) As SheetArea
+            Dim r As Integer, c As Integer
+            Dim area As SheetArea = HitCell(p, r, c)
+            Dim pos As MPosition = If(r >= 0, ToMPosition(r, c), New MPosition(-1, c, -1))
+            range = New MRange(pos.MRow, pos.Column, pos.Row, pos.MRow, pos.Column, pos.Row)
+            Return area
         End Function
 
         Default Public ReadOnly Property Item(ByVal mRow As Integer, ByVal key As String) As MCell
@@ -1556,9 +1658,48 @@ Namespace GrapeCity.Win.ElTabelle
             Columns(column).Hidden = (width <= 0)
         End Sub
 
+        ''' <summary>Sets the width of a column at a template row (the stand-in's columns have one width for every row)</summary>
+        Public Sub SetColumnWidth(ByVal column As Integer, ByVal row As Integer, ByVal width As Integer)
+            SetColumnWidth(column, width)
+        End Sub
+
         Public Function PositionToRectangle(ByVal position As MPosition) As Rectangle
             Return CellRectangle(ViewRow(position.MRow, position.Row), position.Column)
         End Function
+
+        ''' <summary>View row and column of every cell of a range (rows of the records from TopRow of the first to BottomRow of the last)</summary>
+        Private Iterator Function RangeViewCells(ByVal range As MRange) As IEnumerable(Of Point)
+            For m As Integer = range.TopMRow To range.BottomMRow
+                For r As Integer = If(m = range.TopMRow, range.TopRow, 0) To If(m = range.BottomMRow, range.BottomRow, RowsPerMRow - 1)
+                    Dim vr As Integer = ViewRow(m, r)
+                    If vr < 0 OrElse vr >= GridRowCount() Then Continue For
+                    For c As Integer = Math.Max(0, range.LeftColumn) To Math.Min(GridColumnCount() - 1, range.RightColumn)
+                        Yield New Point(c, vr)
+                    Next
+                Next
+            Next
+        End Function
+
+        ''' <summary>Clears the values of the range's cells</summary>
+        Public Sub Clear(ByVal range As MRange)
+            For Each p As Point In RangeViewCells(range)
+                Dim cell As Cell = FindCell(p.Y, p.X)
+                If cell IsNot Nothing Then cell.Value = Nothing
+            Next
+            RefreshView()
+        End Sub
+
+        ''' <summary>Unselects every cell</summary>
+        Protected Sub ClearViewSelection()
+            View.ClearSelection()
+        End Sub
+
+        ''' <summary>Adds the cells of a range to the selection</summary>
+        Protected Sub SelectRange(ByVal range As MRange)
+            For Each p As Point In RangeViewCells(range)
+                If p.Y < View.RowCount AndAlso p.X < View.ColumnCount Then View(p.X, p.Y).Selected = True
+            Next
+        End Sub
 
         Public Function GetSelectionRanges() As MRange()
             Return SelectedViewCells().Select(Function(p)
@@ -1566,6 +1707,13 @@ Namespace GrapeCity.Win.ElTabelle
                                                   Return New MRange(m.MRow, m.Column, m.Row, m.MRow, m.Column, m.Row)
                                               End Function).ToArray()
         End Function
+
+        ''' <summary>Does what a key would do, count times</summary>
+        Public Sub KeyAction(ByVal action As MKeyAction, ByVal count As Integer)
+            For i As Integer = 1 To count
+                KeyAction(action)
+            Next
+        End Sub
 
         Public Sub KeyAction(ByVal action As MKeyAction)
             Select Case action
@@ -1677,7 +1825,13 @@ Namespace GrapeCity.Win.ElTabelle
         End Sub
 
         Protected Overrides Sub OnEditEnded(row As Integer, column As Integer)
-            RaiseEvent LeaveEdit(Me, New MLeaveEditEventArgs(ToMPosition(row, column)))
+            Dim e As New MLeaveEditEventArgs(ToMPosition(row, column))
+            RaiseEvent LeaveEdit(Me, e)
+            If e.NewPositionSet Then
+                ' a handler chose the cell to go to after the edit
+                Dim redirect As MPosition = e.NewPosition
+                If Me.IsHandleCreated Then Me.BeginInvoke(New Action(Sub() ActivePosition = redirect)) Else ActivePosition = redirect
+            End If
         End Sub
 
         ''' <summary>Passes the IME reading of typed text to ResultString handlers (and to the Ime handler)</summary>

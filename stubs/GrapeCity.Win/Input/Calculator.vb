@@ -81,6 +81,12 @@ Namespace GrapeCity.Win.Input
         Public Property Span As Integer
     End Class
 
+    ''' <summary>Where a balloon tip points at its control (any other value: below its left edge).</summary>
+    Public Enum TipPosition
+        [Default] = 0
+        BottomRight = 1000
+    End Enum
+
     ''' <summary>Balloon tip shown beside a control (a Windows Forms ToolTip in balloon style).</summary>
     Public Class BalloonTip
         Inherits System.ComponentModel.Component
@@ -116,6 +122,13 @@ Namespace GrapeCity.Win.Input
             If info.Span > 0 Then AutoPopDelay = info.Span
             Show(control, info.Title, info.Text)
             AutoPopDelay = delay
+        End Sub
+
+        Public Sub Show(ByVal control As Control, ByVal position As TipPosition, ByVal info As BalloonTipInfo)
+            Show(control, info)
+            If position = TipPosition.BottomRight AndAlso m_Control IsNot Nothing Then
+                m_Tip.Show(If(info?.Text, ""), control, control.Width, control.Height, If(AutoHide, AutoPopDelay, Integer.MaxValue \ 2))
+            End If
         End Sub
 
         Public Sub Show(ByVal control As Control, ByVal title As String, ByVal text As String)

@@ -283,6 +283,8 @@ Namespace GrapeCity.Win.Input
         ThreeDimension = 1012
         Update = 1013
         Xp = 1014
+        [New] = 1015
+        [Auto] = 1016
     End Enum
 
     Public Enum ClearAction
@@ -400,7 +402,8 @@ Namespace GrapeCity.Win.Input
         Public Sub New(ByVal keyNames As String(), ByVal actions As KeyActions())
             For i As Integer = 0 To Math.Min(keyNames.Length, actions.Length) - 1
                 Dim k As Keys = ParseKeys(keyNames(i))
-                If k <> Keys.None Then m_Map(k) = actions(i)
+                ' 動作に加えられた修飾キー(Modifier)のビットは動作に含めません
+                If k <> Keys.None Then m_Map(k) = CType(CInt(actions(i)) And &HFFFF, KeyActions)
             Next
         End Sub
 
@@ -492,8 +495,8 @@ Namespace GrapeCity.Win.Input
         Public Property Bottom As Integer
     End Class
 
-    ''' <summary>数値の表示書式(正・負・ゼロ・空の書式)</summary>
-    Public Class NumberDisplayFormat
+    ''' <summary>数値の書式(正・負・ゼロ・空の書式)</summary>
+    Public Class NumberFormat
         Public Sub New()
         End Sub
         Public Sub New(ByVal pattern As String, ByVal positivePrefix As String, ByVal positiveSuffix As String,
@@ -547,6 +550,8 @@ Namespace GrapeCity.Win.Input
     ''' <summary>一覧の項目(値を持つ)</summary>
     Public Class ListItemBase
         Public Property Value As Object
+        ''' <summary>表示する文字(コンボの項目)</summary>
+        Public Property Content As String
     End Class
 
     Public Class ComboItem
@@ -581,8 +586,8 @@ Namespace GrapeCity.Win.Input
         End Operator
     End Class
 
-    ''' <summary>コンボの項目の一覧(Windows Forms のコンボの項目を読みます)</summary>
-    Public Class ListItemCollection
+    ''' <summary>コンボの項目の一覧の基本(Windows Forms のコンボの項目を読みます)</summary>
+    Public Class ListItemCollectionBase
         Implements IEnumerable
         Private ReadOnly m_Items As ComboBox.ObjectCollection
         Public Sub New(ByVal items As ComboBox.ObjectCollection)
@@ -601,6 +606,17 @@ Namespace GrapeCity.Win.Input
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return m_Items.GetEnumerator()
         End Function
+        Public Shared Narrowing Operator CType(ByVal items As ComboBox.ObjectCollection) As ListItemCollectionBase
+            Return If(items Is Nothing, Nothing, New ListItemCollectionBase(items))
+        End Operator
+    End Class
+
+    ''' <summary>コンボの項目の一覧(Windows Forms のコンボの項目を読みます)</summary>
+    Public Class ListItemCollection
+        Inherits ListItemCollectionBase
+        Public Sub New(ByVal items As ComboBox.ObjectCollection)
+            MyBase.New(items)
+        End Sub
         Public Shared Narrowing Operator CType(ByVal items As ComboBox.ObjectCollection) As ListItemCollection
             Return If(items Is Nothing, Nothing, New ListItemCollection(items))
         End Operator
@@ -617,6 +633,16 @@ Namespace GrapeCity.Win.Input
             End Get
             Set(value As Object)
                 Me.Text = If(value Is Nothing, "", value.ToString())
+            End Set
+        End Property
+        ''' <summary>選択項目(項目の型で返します。項目でない選択は Nothing)</summary>
+        <System.ComponentModel.Browsable(False), System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Hidden)>
+        Public Shadows Property SelectedItem As ListItem
+            Get
+                Return TryCast(MyBase.SelectedItem, ListItem)
+            End Get
+            Set(value As ListItem)
+                MyBase.SelectedItem = value
             End Set
         End Property
     End Class
@@ -706,6 +732,20 @@ Namespace GrapeCity.Win.Input
     Public Class EditBase
         Inherits System.Windows.Forms.TextBox
         Private validatingNow As Boolean
+        ''' <summary>The box's own right-click menu with the edit commands (callers add their items to it).</summary>
+        Public Sub New()
+            MyBase.New()
+            Dim menu As New ContextMenu()
+            menu.MenuItems.Add(New MenuItem("元に戻す(&U)", Sub(s, e) Me.Undo()))
+            menu.MenuItems.Add(New MenuItem("-"))
+            menu.MenuItems.Add(New MenuItem("切り取り(&T)", Sub(s, e) Me.Cut()))
+            menu.MenuItems.Add(New MenuItem("コピー(&C)", Sub(s, e) Me.Copy()))
+            menu.MenuItems.Add(New MenuItem("貼り付け(&P)", Sub(s, e) Me.Paste()))
+            menu.MenuItems.Add(New MenuItem("削除(&D)", Sub(s, e) Me.SelectedText = ""))
+            menu.MenuItems.Add(New MenuItem("-"))
+            menu.MenuItems.Add(New MenuItem("すべて選択(&A)", Sub(s, e) Me.SelectAll()))
+            Me.ContextMenu = menu
+        End Sub
         ''' <summary>A Validating handler that moves the focus doesn't validate this box again while it runs (Mono validates on every focus move).</summary>
         Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
             If validatingNow Then Return
@@ -744,9 +784,9 @@ Namespace GrapeCity.Win.Input
         End Sub
     End Class
 
-    ''' <summary>数値の入力書式(表示書式と同じ項目)</summary>
-    Public Class NumberFormat
-        Inherits NumberDisplayFormat
+    ''' <summary>数値の表示書式(入力書式 NumberFormat と同じ項目。NumberFormat としても使えます)</summary>
+    Public Class NumberDisplayFormat
+        Inherits NumberFormat
         Public Sub New()
         End Sub
         Public Sub New(ByVal pattern As String, ByVal positivePrefix As String, ByVal positiveSuffix As String,
@@ -767,8 +807,6 @@ Namespace GrapeCity.Win.Input
         End Sub
         Public Property Image As Object
         Public Property Text As String
-        ''' <summary>表示する文字(コンボの項目)</summary>
-        Public Property Content As String
         Public Property Description As String
         Public Property BackColor As Color
         Public Property Enabled As Boolean = True

@@ -32,6 +32,12 @@ Namespace Infragistics.Win.UltraWinScrollBar
     ''' <summary>Scroll bar (a Windows Forms vertical scroll bar).</summary>
     Public Class UltraScrollBar
         Inherits System.Windows.Forms.VScrollBar
+        Implements System.ComponentModel.ISupportInitialize
+        ''' <summary>Designer initialisation (nothing to do)</summary>
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
     End Class
 
 End Namespace

@@ -42,35 +42,12 @@ Namespace BusinessLogic
             Return c
         End Function
 
-        ''' <summary>
-        ''' db/schema.sql gives M_CmmKomonsakiBumonInfo only its keys so far, while the department copy of 024
-        ''' (InsertInfoFw2BumonInfo) also writes BumonName, BumonLevel and CommonhiBumon: add the ones missing.
-        ''' </summary>
-        Private Shared Sub AddMissingCommonColumns(ByVal con As SqlConnection, ByVal trans As SqlTransaction)
-            Dim have As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
-            Using cmd As New SqlCommand("SELECT * FROM M_CmmKomonsakiBumonInfo WHERE 1 = 0", con, trans)
-                Using reader = cmd.ExecuteReader()
-                    For i As Integer = 0 To reader.FieldCount - 1
-                        have.Add(reader.GetName(i))
-                    Next
-                End Using
-            End Using
-            For Each name As String In New String() {"BumonName", "BumonLevel", "CommonhiBumon"}
-                If Not have.Contains(name) Then
-                    Using cmd As New SqlCommand("ALTER TABLE M_CmmKomonsakiBumonInfo ADD " & name & " nvarchar(100) NULL", con, trans)
-                        cmd.ExecuteNonQuery()
-                    End Using
-                End If
-            Next
-        End Sub
-
         <Fact>
         Public Sub NextYearKeepsOldDepartmentsAndAppendsNewOnes()
             Using con As SqlConnection = Connection.Create("Pap05DB")
                 con.Open()
                 Dim trans As SqlTransaction = con.BeginTransaction()
                 Try
-                    AddMissingCommonColumns(con, trans)
                     Dim seed As New CmmZaiKomonsakiBumonInfoData()
                     AddBumon(seed, 9311, 1, "10", "2", 1)
                     AddBumon(seed, 9311, 2, "11", "2", 2)

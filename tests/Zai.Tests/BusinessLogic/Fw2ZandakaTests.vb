@@ -87,8 +87,6 @@ Namespace BusinessLogic
             g("BSPLKbn") = "0"
             g("ShiyoKbn") = "1"
             gokeiDs.M_ZaiGokeiKamoku.Rows.Add(g)
-            ' The typed DataSet holds a KamokuCodeChar column that M_ZaiGokeiKamoku (db/schema.sql) has not.
-            gokeiDs.M_ZaiGokeiKamoku.Columns.Remove("KamokuCodeChar")
             Assert.Equal(1, New ZaiGokeiKamokuDac().InsertInfo(gokeiDs))
 
             Dim shiwake As New ZaiShiwakeDenpyoData()

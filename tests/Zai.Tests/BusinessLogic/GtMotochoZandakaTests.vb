@@ -117,9 +117,12 @@ Namespace BusinessLogic
             s("NaibuID") = 1
             s("MotoRuikeiKbn") = True
             style.M_ZaiOutputStyle.Rows.Add(s)
+            ' The seed's own row of the client is set aside while the test's row stands.
+            Dim seeded As DataSet = New ZaiOutputStyleDac().SelectInfo(JimushoID, 1)
             Assert.Equal(2, New ZaiKanjoKamokuDac().InsertInfo(kamoku))
             Try
                 Assert.Equal(2, New ZaiShiwakeDenpyoDac().InsertInfo(shiwake))
+                Call New ZaiOutputStyleDac().DeleteInfo(JimushoID, 1)
                 Assert.Equal(1, New ZaiOutputStyleDac().InsertInfo(style))
                 Dim context = NewContext()
                 context.Komonsaki.FromJigyoNendo = #4/1/2026#
@@ -134,6 +137,7 @@ Namespace BusinessLogic
                 Assert.Equal(New Decimal() {1000D, 700D}, lines.Select(Function(r) r.Zandaka).ToArray())
             Finally
                 Call New ZaiOutputStyleDac().DeleteInfo(JimushoID, 1)
+                Call New ZaiOutputStyleDac().InsertInfo(seeded)
                 Call New ZaiShiwakeDenpyoDac().DeleteInfo(JimushoID, 1, 9221)
                 Call New ZaiShiwakeDenpyoDac().DeleteInfo(JimushoID, 1, 9222)
                 Call New ZaiKanjoKamokuDac().DeleteInfo(JimushoID, 1, Genkin)

@@ -62,6 +62,9 @@ Namespace BusinessLogic
             AddShikinGuri(guri, "052", 500000D)
             AddShikinGuri(guri, "191", 800000D)
             AddShikinGuri(guri, "201", 200000D)
+            ' The seed's own row of the client is set aside while the test's row stands.
+            Dim seeded As DataSet = New ZaiOutputStyleDac().SelectInfo(JimushoID, NaibuID)
+            Call New ZaiOutputStyleDac().DeleteInfo(JimushoID, NaibuID)
             Assert.Equal(1, New ZaiOutputStyleDac().InsertInfo(style))
             Try
                 Assert.Equal(4, New ZaiShikinGuriDac().InsertInfo(guri))
@@ -85,6 +88,7 @@ Namespace BusinessLogic
             Finally
                 Call New ZaiShikinGuriDac().DeleteInfo(JimushoID, NaibuID)
                 Call New ZaiOutputStyleDac().DeleteInfo(JimushoID, NaibuID)
+                Call New ZaiOutputStyleDac().InsertInfo(seeded)
             End Try
         End Sub
 

@@ -33,7 +33,6 @@ Public Class GatewayReachesLogicTests
         "Zai.Ks.UI.ServiceGateway ZaiKsChukiInputBusinessLogicGW.GetZaiKessanshoChukiDaiGenponData: logic class ZaiKsChukiInputBusinessLogic left out of the build (ZaiKsChuki150.vb)",
         "Zai.Ks.UI.ServiceGateway ZaiKsChukiInputBusinessLogicGW.GetZaiKessanshoChukiShoGenponData: logic class ZaiKsChukiInputBusinessLogic left out of the build (ZaiKsChuki150.vb)",
         "Zai.Ks.UI.ServiceGateway ZaiKsChushoKaikeiYoryoOutputCreateLogicGW.CreateReportData: logic class ZaiKsChushoKaikeiYoryoOutputCreateLogic left out of the build (ZaiKsChuki150.vb)",
-        "Zai.Ks.UI.ServiceGateway ZaiKsGokiTaihiOutputCreateLogicGW.CreateReportData: logic class ZaiKsGokiTaihiOutputCreateLogic left out of the build (ZaiKsGokiTaihiOutputCreateLogic.vb)",
         "Zai.Ms.UI.ServiceGateway ZaiMsHojoListBusinessLogicGW.SetData: no SetData in ZaiMsHojoListBusinessLogic (SetData of ZaiMsKakuninMarkInputResultData is ZaiMsKakuninMarkInputBusinessLogic's); the gateway method has no caller",
         "Zai.Sh.UI.ServiceGateway ZaiShKentouInputBusinessLogicGW.GetKomonsakiEigyoSeisekiKikanData: logic class ZaiShKentouInputBusinessLogic left out of the build (Zai_Sh_3zenKikan.vb)",
         "Zai.Sh.UI.ServiceGateway ZaiShKentouInputBusinessLogicGW.GetKomonsakiEigyoSeisekiKisuData: logic class ZaiShKentouInputBusinessLogic left out of the build (Zai_Sh_3zenKikan.vb)",

@@ -37,7 +37,6 @@ Public Class UIBaseFormTests
 
     ''' <summary>Screens that don't open yet ("name: reason"). This list only shrinks.</summary>
     Private Shared ReadOnly KnownGaps As String() = {
-        "frmZaiFwUserMenuPreview: NullReferenceException in its Load: the menu base (Framework/UI MenuBase) has no lblMenuNumber / txtMenuOder controls that it lays its label over",
         "frmZaiFwDetailedSlipSearch: InvalidOperationException (Sequence contains no elements) in ZaiFwSeikyuKbnLogic.GetSeikyuKbnMaster: the seed has no M_ZaiSeikyuKbnInfo rows"
     }
 

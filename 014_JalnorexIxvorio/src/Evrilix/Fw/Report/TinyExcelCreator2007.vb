@@ -288,6 +288,8 @@ Namespace Evrilix.Fw.Report
             Automatic = -4105
             Manual = -4135
             Semiautomatic = 2
+            xlCalculationAutomatic = Automatic
+            xlCalculationManual = Manual
         End Enum
 
 

@@ -1,0 +1,74 @@
+Imports Jalnorex.Ixvorio.Framework.Data
+Imports Jalnorex.Ixvorio.Zai.Fw.Data
+Imports Jalnorex.Ixvorio.Zai.Fw.DataAccess
+Imports Jalnorex.Ixvorio.Zai.Sw.BusinessLogic
+Imports Jalnorex.Ixvorio.Zai.Sw.DataAccess
+
+Namespace UI
+
+    ''' <summary>
+    ''' The job of mnuSwShiwakeOverlapCheck (frmZaiSwShiwakeOverlapCheck, whose .vb came into the build this
+    ''' session): of two vouchers that repeat each other, the one the user ticks is deleted (084
+    ''' ZaiSwShiwakeOverlapCheckBusinessLogic.DeleteDenpyo: marked deleted, with its history, then the balances
+    ''' recalculated from that month); the other stays. Seeded client, January 2027 (month 10), vouchers
+    ''' written through the program's journal and history DACs.
+    ''' </summary>
+    <Collection("Database")>
+    Public Class M2SwShiwakeOverlapCheckTests
+
+        Private Shared Function Context() As UserContextData
+            Dim user As New UserContextData() With {.JimushoID = "0001", .SubSystemID = "Zai"}
+            user.User.UserID = "zai01"
+            user.Komonsaki.NaibuID = 1
+            user.Komonsaki.FromJigyoNendo = New Date(2026, 4, 1)
+            user.Komonsaki.ToJigyoNendo = New Date(2027, 3, 31)
+            Return user
+        End Function
+
+        Private Shared Sub Voucher(ByVal serial As Integer)
+            Dim ds As New ZaiShiwakeDenpyoData()
+            Dim row = ds.M_ZaiShiwakeDenpyo.NewM_ZaiShiwakeDenpyoRow()
+            row.JimushoID = "0001"
+            row.NaibuID = 1
+            row.SerialNumber = serial
+            row.DeleteKbn = False
+            row.KessanKbn = "0"
+            row.DenpyoDate = New Date(2027, 1, 25)
+            row.KariKamokuNaibuID = 7
+            row.KashiKamokuNaibuID = 1
+            row.KariKazeiKbn = 0
+            row.KashiKazeiKbn = 0
+            row.KariZeiritsuKbn = "0"
+            row.KashiZeiritsuKbn = "0"
+            row.KariInputKbn = "0"
+            row.KashiInputKbn = "0"
+            row.Kingaku = 3300
+            row.Tekiyo = "overlap"
+            ds.M_ZaiShiwakeDenpyo.AddM_ZaiShiwakeDenpyoRow(row)
+            Call New ZaiShiwakeDenpyoDac().InsertInfo(ds, UserID:="zai01")
+            ' A voucher entered through the journal screens has its first history row; the deletion adds the next one.
+            Call New ZaiSwHistoryDac().InsertInfoToNewHistry(Context(), row, "1", "1")
+        End Sub
+
+        Private Shared Function IsDeleted(ByVal serial As Integer) As Boolean
+            Return DirectCast(New ZaiShiwakeDenpyoDac().SelectInfo("0001", 1, serial), ZaiShiwakeDenpyoData).M_ZaiShiwakeDenpyo.Single().DeleteKbn
+        End Function
+
+        <Fact>
+        Public Sub TheTickedRepeatIsDeletedAndTheOtherStays()
+            Voucher(9811)
+            Voucher(9812)
+            Try
+                Call New ZaiSwShiwakeOverlapCheckBusinessLogic().DeleteDenpyo(Context(), 10, False, New List(Of Integer) From {9812})
+
+                Assert.False(IsDeleted(9811))
+                Assert.True(IsDeleted(9812))
+            Finally
+                Call New ZaiShiwakeDenpyoDac().DeleteInfo("0001", 1, 9811)
+                Call New ZaiShiwakeDenpyoDac().DeleteInfo("0001", 1, 9812)
+            End Try
+        End Sub
+
+    End Class
+
+End Namespace

@@ -1,0 +1,51 @@
+Imports System.Reflection
+Imports Jalnorex.Ixvorio.Zai.Fw.Data
+Imports Jalnorex.Ixvorio.Zai.Fw.UI
+Imports Jalnorex.Ixvorio.Zai.Sw.UI
+
+Namespace UI
+
+    ''' <summary>
+    ''' The journal verify screen (mnuSwVerify, frmZaiSwVerify, in the build since this session): the billing-kbn code
+    ''' typed on a side must be the code of one of the billing kbns valid on the voucher's date (IsCheckSeikyuKbn, the
+    ''' check F10 and the field's exit run); an unknown code is refused, a listed one passes. The screen is built and
+    ''' loaded on the menu's thread with the seeded user, as the menu opens it (its message boxes are closed there).
+    ''' </summary>
+    <Collection("Database")>
+    Public Class M2SwVerifyTests
+        Private ReadOnly ui As MenuJobTests.MenuThread = UiThread.Common
+
+        <Fact>
+        Public Sub TheTypedBillingCodeMustBeAKbnOfTheDate()
+            Dim unknownRefused As Boolean = False
+            Dim listedPasses As Boolean = False
+            Dim listed As String = Nothing
+            Dim failure As String = ui.Run(Function()
+                                               Dim menu As frmZaiFwMenu = Program.CreateMenu()
+                                               Dim f As New frmZaiSwVerify()
+                                               Try
+                                                   f.UserContext = menu.UserContext
+                                                   f.Show()
+                                                   Application.DoEvents()
+                                                   Dim check As MethodInfo = GetType(frmZaiSwVerify).GetMethod("IsCheckSeikyuKbn", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                                   Dim kbns = New Jalnorex.Ixvorio.Zai.Fw.UI.ServiceGateway.ZaiFwSeikyuKbnLogicGW().GetSeikyuKbn(menu.UserContext, ZaiFwUIUtil.GetZeiritsuValidDate(menu.UserContext, ZaiFwConst.KiKbn.TouKi), False, False)
+                                                   If kbns Is Nothing OrElse kbns.Count = 0 Then Return "no billing kbn in the seed for the date"
+                                                   listed = kbns(0).Code.ToString()
+                                                   unknownRefused = CBool(check.Invoke(f, New Object() {"98765", True}))
+                                                   listedPasses = Not CBool(check.Invoke(f, New Object() {listed, True}))
+                                                   Return Nothing
+                                               Finally
+                                                   f.Close()
+                                                   f.Dispose()
+                                                   menu.Close()
+                                                   menu.Dispose()
+                                               End Try
+                                           End Function, TimeSpan.FromSeconds(90))
+            Assert.Null(failure)
+            Assert.True(unknownRefused, "an unknown code passed")
+            Assert.True(listedPasses, "the listed code " & listed & " was refused")
+        End Sub
+
+    End Class
+
+End Namespace

@@ -1,0 +1,87 @@
+Imports System.Threading
+Imports Jalnorex.Ixvorio.Framework.UI
+Imports Jalnorex.Ixvorio.Zai.Bm.UI.ServiceGateway
+Imports Jalnorex.Ixvorio.Zai.Fw.UI
+
+''' <summary>
+''' The department-list jobs of 060 (mnuBmHaifusakiInput: the allocation departments, kind "1";
+''' mnuBmNinniShukeisakiInput: the summary departments, kind "2"): the screen lists the client's
+''' departments of its own kind, by code, and none of the other kind. One department of each kind
+''' is stored through the screens' own gateway first and taken out again at the end.
+''' </summary>
+<Collection("Database")>
+Public Class M4BmDepartmentListJobTests
+
+    <Theory>
+    <InlineData("frmZaiBmHaifusakiInput", "1", "2")>
+    <InlineData("frmZaiBmNinniShukeisakiInput", "2", "1")>
+    Public Sub ScreenListsTheDepartmentsOfItsKindOnly(formName As String, kind As String, otherKind As String)
+        Dim shown As New List(Of String)()
+        Dim errors As New List(Of String)()
+        UiThread.Run(Sub()
+                         Dim onError As ThreadExceptionEventHandler = Sub(s, e) errors.Add(e.Exception.ToString())
+                         AddHandler Application.ThreadException, onError
+                         Dim menu As frmZaiFwMenu = Program.CreateMenu()
+                         Dim opened As Form = Nothing
+                         Try
+                             Store(menu.UserContext, kind, "M41", "M4部門" & kind)
+                             Store(menu.UserContext, otherKind, "M42", "M4部門" & otherKind)
+                             menu.Show()
+                             Application.DoEvents()
+                             Dim before As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
+                             FormController.Instance.Open(formName, menu, Nothing)
+                             Application.DoEvents()
+                             opened = Application.OpenForms.Cast(Of Form)().First(Function(f) Not before.Contains(f) AndAlso f.Name = formName)
+                             Dim sheet = DirectCast(opened.Controls.Find("dgdBumonInfo", True).Single(), JalnorexMultiRowSheetEx)
+                             For r As Integer = 0 To sheet.MaxMRows - 1
+                                 Dim code As Object = sheet(r, 0, 0).Value
+                                 If code IsNot Nothing AndAlso Not IsDBNull(code) AndAlso code.ToString().Trim() <> "" Then
+                                     shown.Add(code.ToString().Trim() & " " & sheet(r, 1, 0).Text)
+                                 End If
+                             Next
+                         Finally
+                             If opened IsNot Nothing AndAlso Not opened.IsDisposed Then opened.Close()
+                             Application.DoEvents()
+                             If opened IsNot Nothing AndAlso Not opened.IsDisposed Then opened.Dispose()
+                             RemoveAll(menu.UserContext, kind)
+                             RemoveAll(menu.UserContext, otherKind)
+                             menu.Close()
+                             Application.DoEvents()
+                             RemoveHandler Application.ThreadException, onError
+                         End Try
+                     End Sub)
+        Assert.Empty(errors)
+        Assert.Equal(New String() {"M41 M4部門" & kind}, shown.ToArray())
+    End Sub
+
+    ''' <summary>Stores a department of the kind through the gateway the screen saves with.</summary>
+    Private Shared Sub Store(context As Jalnorex.Ixvorio.Framework.Data.UserContextData, kind As String, code As String, name As String)
+        Dim gw As New ZaiBmHaifuShukeiInputBusinessLogicGW()
+        Dim data = gw.GetData(context, kind)
+        Dim table = data.BumonInfo.M_CmmZaiKomonsakiBumonInfo
+        Dim row = table.NewM_CmmZaiKomonsakiBumonInfoRow()
+        Dim max As Object = table.Compute("MAX(BumonNaibuID)", "")
+        row("BumonNaibuID") = If(IsDBNull(max), 0, CInt(max)) + 1
+        row("JimushoID") = context.JimushoID
+        row("NaibuID") = context.Komonsaki.NaibuID
+        row("BumonLevel") = If(kind = "1", "0", "1")
+        row("KyotsuhiBumon") = kind
+        row("HaifuGakuKbn") = "0"
+        row("JigyoKbn") = "0"
+        row("BumonCode") = code
+        row("BumonName") = name
+        row("Furigana") = ""
+        table.AddM_CmmZaiKomonsakiBumonInfoRow(row)
+        gw.SetData(context, kind, data)
+    End Sub
+
+    Private Shared Sub RemoveAll(context As Jalnorex.Ixvorio.Framework.Data.UserContextData, kind As String)
+        Dim gw As New ZaiBmHaifuShukeiInputBusinessLogicGW()
+        Dim data = gw.GetData(context, kind)
+        For Each row As DataRow In data.BumonInfo.M_CmmZaiKomonsakiBumonInfo.Select("BumonCode LIKE 'M4%'")
+            row.Delete()
+        Next
+        gw.SetData(context, kind, data)
+    End Sub
+
+End Class

@@ -1,0 +1,115 @@
+Imports Infragistics.Win.UltraWinTree
+Imports Jalnorex.Ixvorio.Framework.UI
+
+''' <summary>
+''' Rules of the framework screens that jobs rest on (U1, session 4):
+''' the tree input screen's [次へ] tells the shown page before it moves (003's basic-info and summary pages validate
+''' there, and a page that keeps an input error is not left), and a multi-row list's UpdateData puts the edited
+''' cells into its data before the screen reads them (019's tax-rate replacement reads the table right after it).
+''' Each case runs on the UI thread of a MenuThread.
+''' </summary>
+Public Class U1FrameworkUIRuleTests
+    Private ReadOnly ui As MenuJobTests.MenuThread = UiThread.Common
+
+    <Fact>
+    Public Sub NextButtonTellsThePageThenMovesOn()
+        Dim told As Boolean
+        Dim shownAfter As String = Nothing
+        OnUiThread(Sub()
+                       Using f As New U1TreeTestForm()
+                           f.Show()
+                           Application.DoEvents()
+                           Dim first As U1TreeTestPage = DirectCast(f.CurrentPage, U1TreeTestPage)
+                           f.PressNext()
+                           Application.DoEvents()
+                           told = first.ToldNext
+                           shownAfter = f.CurrentPage.Name
+                       End Using
+                   End Sub)
+        Assert.True(told)
+        Assert.Equal(NameOf(U1TreeTestPage2), shownAfter)
+    End Sub
+
+    <Fact>
+    Public Sub NextButtonStaysOnAPageWithAnInputError()
+        Dim shownAfter As String = Nothing
+        OnUiThread(Sub()
+                       Using f As New U1TreeTestForm()
+                           f.Show()
+                           Application.DoEvents()
+                           DirectCast(f.CurrentPage, U1TreeTestPage).ErrorOnNext = True
+                           f.PressNext()
+                           Application.DoEvents()
+                           shownAfter = f.CurrentPage.Name
+                       End Using
+                   End Sub)
+        Assert.Equal(NameOf(U1TreeTestPage), shownAfter)
+    End Sub
+
+    <Fact>
+    Public Sub UpdateDataPutsTheEditedCellsIntoTheTable()
+        Dim stored As Object = Nothing
+        OnUiThread(Sub()
+                       Dim table As New DataTable()
+                       table.Columns.Add("AfterKingaku", GetType(Decimal))
+                       table.Rows.Add(100D)
+                       Using sheet As New JalnorexMultiRowSheetEx()
+                           sheet.Template.Cells.SetKey("AfterKingaku", 0, 0)
+                           sheet.MaxMRows = 1
+                           sheet.DataSource = table
+                           sheet(0, "AfterKingaku").Value = 250D
+                           sheet.UpdateData()
+                       End Using
+                       stored = table.Rows(0)("AfterKingaku")
+                   End Sub)
+        Assert.Equal(250D, stored)
+    End Sub
+
+    Private Sub OnUiThread(body As Action)
+        Dim failure As String = ui.Run(Function()
+                                           body()
+                                           Return Nothing
+                                       End Function, TimeSpan.FromSeconds(60))
+        Assert.True(failure Is Nothing, failure)
+    End Sub
+
+End Class
+
+''' <summary>A tree input screen with two pages, as 003's basic-info screen builds its tree.</summary>
+Public Class U1TreeTestForm
+    Inherits TreeInputBase2
+
+    Public Sub New()
+        MyBase.New()
+        NodeAdd("page1", "Page 1", NameOf(U1TreeTestPage), Nothing, Nothing, NodeStyle.Standard, CheckState.Unchecked, Nothing, True)
+        NodeAdd("page2", "Page 2", NameOf(U1TreeTestPage2), Nothing, Nothing, NodeStyle.Standard, CheckState.Unchecked, Nothing, True)
+        CreateInstance()
+    End Sub
+
+    ''' <summary>What clicking [次へ] does</summary>
+    Public Sub PressNext()
+        btnBaseMoveNext.PerformClick()
+    End Sub
+End Class
+
+''' <summary>A page that validates on [次へ] and refuses to be left with an error, as 003's pages do.</summary>
+Public Class U1TreeTestPage
+    Inherits TreePageBase2
+
+    Public Property ToldNext As Boolean
+    Public Property ErrorOnNext As Boolean
+    Private m_HasError As Boolean
+
+    Private Sub Page_Next() Handles Me.Click_btnBaseMoveNext
+        ToldNext = True
+        m_HasError = ErrorOnNext
+    End Sub
+
+    Protected Overrides Function PageBeforeSelect() As Boolean
+        Return Not m_HasError
+    End Function
+End Class
+
+Public Class U1TreeTestPage2
+    Inherits TreePageBase2
+End Class
