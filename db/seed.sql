@@ -318,3 +318,24 @@ INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, 
 INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, LastUpdateTime) VALUES (N'ShKeisanHenkanTaika', N'ZaiShKeisanHenkanTaikaOutputEditControl', N'ShKeisanHenkanTaika', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, LastUpdateTime) VALUES (N'ShKeisanKashidaore', N'ZaiShKeisanKashidaoreOutputEditControl', N'ShKeisanKashidaore', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, LastUpdateTime) VALUES (N'ShKeisanKazeiShiireMeisai', N'ZaiShKeisanKazeiShiireMeisaiOutputEditControl', N'ShKeisanKazeiShiireMeisai', N'zai01', N'2026-04-01');
+
+-- the element ranges of the year-end carry-forward (031 ZaiFw2ZandakaCalcLogic.YokukiKishuZanCalc sums the accounts whose
+-- YosoKbn starts with them: assets ('1'), liabilities and net assets ('2', '3'); the profit goes to the retained-earnings
+-- element); the seeded
+-- accounts carry YosoKbn '0', so both sums are 0 and no account takes the profit
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeShisan', N'1', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeFusaiJunshisan', N'2', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeFusaiJunshisan', N'3', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'KurikoshiRiekiJoyokin', N'3', N'0', N'zai01', N'2026-04-01');
+
+-- the consumption-tax system accounts (仮払消費税 / 仮受消費税) the daily sheet, the ledgers and the journal entry find by
+-- their element ids (KaribaraiShohizei / KariukeShohizei; 084 ZaiSwNikkeiHyoBusinessLogic reads row 0 of each)
+INSERT INTO M_ZaiKanjoKamoku (JimushoID, NaibuID, KamokuNaibuID, ShiyoKbn, KamokuCode, KamokuCodeChar, KamokuName, HyojiName, Furigana, KubunHenkoKbn, YosoKbn, KariKashiKbn, BSPLKbn, TotalHyoKbn, TotalGyoKbn, TotalLevelKbn, TotalSeifuKbn, ShukeisakiNaibuID, BumonShiyoKbn, ProjectShiyoKbn, KazeiKbn, ZeirituKbn, ZeiritsuHenkoKbn, InputKbn, SeikyuKbn, GokeiTenkiKbn, HojoShiyoKbn, SpaceHojoShiyoKbn, HojoNameTenkiKbn, HojoMeisaiOutputKbn, GuideDispKbn, ShuyoChangeKbn, LastUpdateUserID, LastUpdateTime, TokureiName) VALUES (N'0001', 1, 10, N'1', 191, N'191', N'仮払消費税', N'仮払消費税', N'', 0, N'B1', N'0', N'0', N'0', 0, 0, N'0', 0, 0, 0, 0, N'0', N'0', N'0', N'0', 0, 0, 0, 0, 0, N'1', 0, N'zai01', N'2026-04-01', N'');
+INSERT INTO M_ZaiKanjoKamoku (JimushoID, NaibuID, KamokuNaibuID, ShiyoKbn, KamokuCode, KamokuCodeChar, KamokuName, HyojiName, Furigana, KubunHenkoKbn, YosoKbn, KariKashiKbn, BSPLKbn, TotalHyoKbn, TotalGyoKbn, TotalLevelKbn, TotalSeifuKbn, ShukeisakiNaibuID, BumonShiyoKbn, ProjectShiyoKbn, KazeiKbn, ZeirituKbn, ZeiritsuHenkoKbn, InputKbn, SeikyuKbn, GokeiTenkiKbn, HojoShiyoKbn, SpaceHojoShiyoKbn, HojoNameTenkiKbn, HojoMeisaiOutputKbn, GuideDispKbn, ShuyoChangeKbn, LastUpdateUserID, LastUpdateTime, TokureiName) VALUES (N'0001', 1, 11, N'1', 341, N'341', N'仮受消費税', N'仮受消費税', N'', 0, N'C1', N'1', N'0', N'0', 0, 0, N'0', 0, 0, 0, 0, N'0', N'0', N'0', N'0', 0, 0, 0, 0, 0, N'1', 0, N'zai01', N'2026-04-01', N'');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'KaribaraiShohizei', N'B', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'KariukeShohizei', N'C', N'0', N'zai01', N'2026-04-01');
+-- the other account-group ranges the journal screens' account guide reads (089 ZaiFwImplantGuideKamoku: expenses, revenue,
+-- manufacturing cost); like the two above they match none of the seeded accounts (YosoKbn '0')
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeHiyo2', N'5', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeShueki', N'4', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeSeizogenka', N'6', N'0', N'zai01', N'2026-04-01');

@@ -515,7 +515,7 @@ Partial Public Class CZaiHibetsuShukeiKoteiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiHibetsuShukeiKoteiRow(ByVal Title As String, ByVal FromJigyoNendoGengo As String, ByVal FromJigyoNendoYear As Integer, ByVal FromJigyoNendoMonth As Integer, ByVal FromJigyoNendoDay As Integer, ByVal ToJigyoNendoGengo As String, ByVal ToJigyoNendoYear As Integer, ByVal ToJigyoNendoMonth As Integer, ByVal ToJigyoNendoDay As Integer, ByVal OutputGengo As String, ByVal OutputNen As Integer, ByVal OutputTsuki As Integer, ByVal Tsukisu As Integer, ByVal Tanni As String, ByVal KomonsakiCode As String, ByVal KomonsakiName As String, ByVal OutputTsukisu As String) As C_ZaiHibetsuShukeiKoteiRow
+        Public Overloads Function AddC_ZaiHibetsuShukeiKoteiRow(ByVal Title As String, ByVal FromJigyoNendoGengo As String, ByVal FromJigyoNendoYear As Integer, ByVal FromJigyoNendoMonth As Integer, ByVal FromJigyoNendoDay As Integer, ByVal ToJigyoNendoGengo As String, ByVal ToJigyoNendoYear As Integer, ByVal ToJigyoNendoMonth As Integer, ByVal ToJigyoNendoDay As Integer, ByVal OutputGengo As String, ByVal OutputNen As Integer, ByVal OutputTsuki As Integer, ByVal Tsukisu As String, ByVal Tanni As String, ByVal KomonsakiCode As String, ByVal KomonsakiName As String, ByVal OutputTsukisu As String) As C_ZaiHibetsuShukeiKoteiRow
             Dim rowC_ZaiHibetsuShukeiKoteiRow As C_ZaiHibetsuShukeiKoteiRow = CType(Me.NewRow,C_ZaiHibetsuShukeiKoteiRow)
             Dim columnValuesArray() As Object = New Object() {Title, FromJigyoNendoGengo, FromJigyoNendoYear, FromJigyoNendoMonth, FromJigyoNendoDay, ToJigyoNendoGengo, ToJigyoNendoYear, ToJigyoNendoMonth, ToJigyoNendoDay, OutputGengo, OutputNen, OutputTsuki, Tsukisu, Tanni, KomonsakiCode, KomonsakiName, OutputTsukisu}
             rowC_ZaiHibetsuShukeiKoteiRow.ItemArray = columnValuesArray
@@ -586,7 +586,7 @@ Partial Public Class CZaiHibetsuShukeiKoteiData
             MyBase.Columns.Add(Me.columnOutputNen)
             Me.columnOutputTsuki = New Global.System.Data.DataColumn("OutputTsuki", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOutputTsuki)
-            Me.columnTsukisu = New Global.System.Data.DataColumn("Tsukisu", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTsukisu = New Global.System.Data.DataColumn("Tsukisu", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsukisu)
             Me.columnTanni = New Global.System.Data.DataColumn("Tanni", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTanni)
@@ -1035,10 +1035,10 @@ Partial Public Class CZaiHibetsuShukeiKoteiData
             End Set
         End Property
         
-        Public Property Tsukisu() As Integer
+        Public Property Tsukisu() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiHibetsuShukeiKotei.TsukisuColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiHibetsuShukeiKotei.TsukisuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiHibetsuShukeiKotei' にある列 'Tsukisu' の値は DBNull です。", e)
                 End Try

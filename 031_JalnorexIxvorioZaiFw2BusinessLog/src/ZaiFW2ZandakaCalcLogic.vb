@@ -944,10 +944,10 @@ Public Class ZaiFw2ZandakaCalcLogic
         Next
 
         ' Rows with TotalSeifuKbn 'P' add and rows with 'M' subtract: sums of 500 and 120 give
-        ' 380. Compute returns DBNull when no row matches, so each sum goes through
+        ' 380. The OR terms are bracketed so the sign condition holds for every range. Compute returns DBNull when no row matches, so each sum goes through
         ' NullReplace.NDec.
-        total = NullReplace.NDec(kamokuZandaka.C_ZaiKamokuZandaka.Compute("Sum(Zandaka13)", strBuild.ToString() + " And TotalSeifuKbn = 'P'")) - _
-                NullReplace.NDec(kamokuZandaka.C_ZaiKamokuZandaka.Compute("Sum(Zandaka13)", strBuild.ToString() + " And TotalSeifuKbn = 'M'"))
+        total = NullReplace.NDec(kamokuZandaka.C_ZaiKamokuZandaka.Compute("Sum(Zandaka13)", "(" + strBuild.ToString() + ") And TotalSeifuKbn = 'P'")) - _
+                NullReplace.NDec(kamokuZandaka.C_ZaiKamokuZandaka.Compute("Sum(Zandaka13)", "(" + strBuild.ToString() + ") And TotalSeifuKbn = 'M'"))
 
         strBuild = Nothing
         Return total

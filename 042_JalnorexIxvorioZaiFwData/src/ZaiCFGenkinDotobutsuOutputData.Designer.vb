@@ -277,6 +277,12 @@ Partial Public Class ZaiCFGenkinDotobutsuOutputData
         
         Private columnOutputNumber As Global.System.Data.DataColumn
         
+        Private columnOutputGroup As Global.System.Data.DataColumn
+        
+        Private columnItemName1 As Global.System.Data.DataColumn
+        
+        Private columnItemName2 As Global.System.Data.DataColumn
+        
         Private columnRowVersion As Global.System.Data.DataColumn
         
         Private columnLastUpdateUserID As Global.System.Data.DataColumn
@@ -331,6 +337,30 @@ Partial Public Class ZaiCFGenkinDotobutsuOutputData
         Public ReadOnly Property OutputNumberColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnOutputNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OutputGroupColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOutputGroup
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ItemName1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemName1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ItemName2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemName2
             End Get
         End Property
         
@@ -395,9 +425,9 @@ Partial Public Class ZaiCFGenkinDotobutsuOutputData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiCFGenkinDotobutsuOutputRow(ByVal JimushoID As String, ByVal OutputNumber As Integer, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiCFGenkinDotobutsuOutputRow
+        Public Overloads Function AddM_ZaiCFGenkinDotobutsuOutputRow(ByVal JimushoID As String, ByVal OutputNumber As Integer, ByVal OutputGroup As String, ByVal ItemName1 As String, ByVal ItemName2 As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiCFGenkinDotobutsuOutputRow
             Dim rowM_ZaiCFGenkinDotobutsuOutputRow As M_ZaiCFGenkinDotobutsuOutputRow = CType(Me.NewRow,M_ZaiCFGenkinDotobutsuOutputRow)
-            Dim columnValuesArray() As Object = New Object() {JimushoID, OutputNumber, RowVersion, LastUpdateUserID, LastUpdateTime}
+            Dim columnValuesArray() As Object = New Object() {JimushoID, OutputNumber, OutputGroup, ItemName1, ItemName2, RowVersion, LastUpdateUserID, LastUpdateTime}
             rowM_ZaiCFGenkinDotobutsuOutputRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowM_ZaiCFGenkinDotobutsuOutputRow)
             Return rowM_ZaiCFGenkinDotobutsuOutputRow
@@ -422,6 +452,9 @@ Partial Public Class ZaiCFGenkinDotobutsuOutputData
         Friend Sub InitVars()
             Me.columnJimushoID = MyBase.Columns("JimushoID")
             Me.columnOutputNumber = MyBase.Columns("OutputNumber")
+            Me.columnOutputGroup = MyBase.Columns("OutputGroup")
+            Me.columnItemName1 = MyBase.Columns("ItemName1")
+            Me.columnItemName2 = MyBase.Columns("ItemName2")
             Me.columnRowVersion = MyBase.Columns("RowVersion")
             Me.columnLastUpdateUserID = MyBase.Columns("LastUpdateUserID")
             Me.columnLastUpdateTime = MyBase.Columns("LastUpdateTime")
@@ -434,6 +467,12 @@ Partial Public Class ZaiCFGenkinDotobutsuOutputData
             MyBase.Columns.Add(Me.columnJimushoID)
             Me.columnOutputNumber = New Global.System.Data.DataColumn("OutputNumber", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOutputNumber)
+            Me.columnOutputGroup = New Global.System.Data.DataColumn("OutputGroup", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOutputGroup)
+            Me.columnItemName1 = New Global.System.Data.DataColumn("ItemName1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemName1)
+            Me.columnItemName2 = New Global.System.Data.DataColumn("ItemName2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemName2)
             Me.columnRowVersion = New Global.System.Data.DataColumn("RowVersion", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRowVersion)
             Me.columnLastUpdateUserID = New Global.System.Data.DataColumn("LastUpdateUserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -630,6 +669,78 @@ Partial Public Class ZaiCFGenkinDotobutsuOutputData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NOutputGroup() As Object
+            Get
+                Return Me(Me.tableM_ZaiCFGenkinDotobutsuOutput.OutputGroupColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiCFGenkinDotobutsuOutput.OutputGroupColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property OutputGroup() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiCFGenkinDotobutsuOutput.OutputGroupColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiCFGenkinDotobutsuOutput' にある列 'OutputGroup' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiCFGenkinDotobutsuOutput.OutputGroupColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NItemName1() As Object
+            Get
+                Return Me(Me.tableM_ZaiCFGenkinDotobutsuOutput.ItemName1Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiCFGenkinDotobutsuOutput.ItemName1Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property ItemName1() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiCFGenkinDotobutsuOutput.ItemName1Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiCFGenkinDotobutsuOutput' にある列 'ItemName1' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiCFGenkinDotobutsuOutput.ItemName1Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NItemName2() As Object
+            Get
+                Return Me(Me.tableM_ZaiCFGenkinDotobutsuOutput.ItemName2Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiCFGenkinDotobutsuOutput.ItemName2Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property ItemName2() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiCFGenkinDotobutsuOutput.ItemName2Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiCFGenkinDotobutsuOutput' にある列 'ItemName2' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiCFGenkinDotobutsuOutput.ItemName2Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NRowVersion() As Object
             Get
                 Return Me(Me.tableM_ZaiCFGenkinDotobutsuOutput.RowVersionColumn.ColumnName)
@@ -722,6 +833,42 @@ Partial Public Class ZaiCFGenkinDotobutsuOutputData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetOutputNumberNull()
             Me(Me.tableM_ZaiCFGenkinDotobutsuOutput.OutputNumberColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsOutputGroupNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiCFGenkinDotobutsuOutput.OutputGroupColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetOutputGroupNull()
+            Me(Me.tableM_ZaiCFGenkinDotobutsuOutput.OutputGroupColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsItemName1Null() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiCFGenkinDotobutsuOutput.ItemName1Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetItemName1Null()
+            Me(Me.tableM_ZaiCFGenkinDotobutsuOutput.ItemName1Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsItemName2Null() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiCFGenkinDotobutsuOutput.ItemName2Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetItemName2Null()
+            Me(Me.tableM_ZaiCFGenkinDotobutsuOutput.ItemName2Column.ColumnName) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

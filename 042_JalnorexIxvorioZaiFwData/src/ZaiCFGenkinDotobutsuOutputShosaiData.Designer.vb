@@ -281,6 +281,14 @@ Partial Public Class ZaiCFGenkinDotobutsuOutputShosaiData
         
         Private columnKishuKimatsuKbn As Global.System.Data.DataColumn
         
+        Private columnShikibetsuKamokuKbn As Global.System.Data.DataColumn
+        
+        Private columnShikibetsuKamokuNaibuID As Global.System.Data.DataColumn
+        
+        Private columnChoseiInputKbn As Global.System.Data.DataColumn
+        
+        Private columnKagenKbn As Global.System.Data.DataColumn
+        
         Private columnRowVersion As Global.System.Data.DataColumn
         
         Private columnLastUpdateUserID As Global.System.Data.DataColumn
@@ -356,6 +364,38 @@ Partial Public Class ZaiCFGenkinDotobutsuOutputShosaiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ShikibetsuKamokuKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShikibetsuKamokuKbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ShikibetsuKamokuNaibuIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShikibetsuKamokuNaibuID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ChoseiInputKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnChoseiInputKbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KagenKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKagenKbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property RowVersionColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnRowVersion
@@ -415,9 +455,9 @@ Partial Public Class ZaiCFGenkinDotobutsuOutputShosaiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiCFGenkinDotobutsuOutputShosaiRow(ByVal JimushoID As String, ByVal OutputNumber As Integer, ByVal Renban As Integer, ByVal KishuKimatsuKbn As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiCFGenkinDotobutsuOutputShosaiRow
+        Public Overloads Function AddM_ZaiCFGenkinDotobutsuOutputShosaiRow(ByVal JimushoID As String, ByVal OutputNumber As Integer, ByVal Renban As Integer, ByVal KishuKimatsuKbn As String, ByVal ShikibetsuKamokuKbn As String, ByVal ShikibetsuKamokuNaibuID As Integer, ByVal ChoseiInputKbn As String, ByVal KagenKbn As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiCFGenkinDotobutsuOutputShosaiRow
             Dim rowM_ZaiCFGenkinDotobutsuOutputShosaiRow As M_ZaiCFGenkinDotobutsuOutputShosaiRow = CType(Me.NewRow,M_ZaiCFGenkinDotobutsuOutputShosaiRow)
-            Dim columnValuesArray() As Object = New Object() {JimushoID, OutputNumber, Renban, KishuKimatsuKbn, RowVersion, LastUpdateUserID, LastUpdateTime}
+            Dim columnValuesArray() As Object = New Object() {JimushoID, OutputNumber, Renban, KishuKimatsuKbn, ShikibetsuKamokuKbn, ShikibetsuKamokuNaibuID, ChoseiInputKbn, KagenKbn, RowVersion, LastUpdateUserID, LastUpdateTime}
             rowM_ZaiCFGenkinDotobutsuOutputShosaiRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowM_ZaiCFGenkinDotobutsuOutputShosaiRow)
             Return rowM_ZaiCFGenkinDotobutsuOutputShosaiRow
@@ -444,6 +484,10 @@ Partial Public Class ZaiCFGenkinDotobutsuOutputShosaiData
             Me.columnOutputNumber = MyBase.Columns("OutputNumber")
             Me.columnRenban = MyBase.Columns("Renban")
             Me.columnKishuKimatsuKbn = MyBase.Columns("KishuKimatsuKbn")
+            Me.columnShikibetsuKamokuKbn = MyBase.Columns("ShikibetsuKamokuKbn")
+            Me.columnShikibetsuKamokuNaibuID = MyBase.Columns("ShikibetsuKamokuNaibuID")
+            Me.columnChoseiInputKbn = MyBase.Columns("ChoseiInputKbn")
+            Me.columnKagenKbn = MyBase.Columns("KagenKbn")
             Me.columnRowVersion = MyBase.Columns("RowVersion")
             Me.columnLastUpdateUserID = MyBase.Columns("LastUpdateUserID")
             Me.columnLastUpdateTime = MyBase.Columns("LastUpdateTime")
@@ -460,6 +504,14 @@ Partial Public Class ZaiCFGenkinDotobutsuOutputShosaiData
             MyBase.Columns.Add(Me.columnRenban)
             Me.columnKishuKimatsuKbn = New Global.System.Data.DataColumn("KishuKimatsuKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKishuKimatsuKbn)
+            Me.columnShikibetsuKamokuKbn = New Global.System.Data.DataColumn("ShikibetsuKamokuKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShikibetsuKamokuKbn)
+            Me.columnShikibetsuKamokuNaibuID = New Global.System.Data.DataColumn("ShikibetsuKamokuNaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShikibetsuKamokuNaibuID)
+            Me.columnChoseiInputKbn = New Global.System.Data.DataColumn("ChoseiInputKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChoseiInputKbn)
+            Me.columnKagenKbn = New Global.System.Data.DataColumn("KagenKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKagenKbn)
             Me.columnRowVersion = New Global.System.Data.DataColumn("RowVersion", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRowVersion)
             Me.columnLastUpdateUserID = New Global.System.Data.DataColumn("LastUpdateUserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -704,6 +756,102 @@ Partial Public Class ZaiCFGenkinDotobutsuOutputShosaiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NShikibetsuKamokuKbn() As Object
+            Get
+                Return Me(Me.tableM_ZaiCFGenkinDotobutsuOutputShosai.ShikibetsuKamokuKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiCFGenkinDotobutsuOutputShosai.ShikibetsuKamokuKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property ShikibetsuKamokuKbn() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiCFGenkinDotobutsuOutputShosai.ShikibetsuKamokuKbnColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiCFGenkinDotobutsuOutputShosai' にある列 'ShikibetsuKamokuKbn' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiCFGenkinDotobutsuOutputShosai.ShikibetsuKamokuKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NShikibetsuKamokuNaibuID() As Object
+            Get
+                Return Me(Me.tableM_ZaiCFGenkinDotobutsuOutputShosai.ShikibetsuKamokuNaibuIDColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiCFGenkinDotobutsuOutputShosai.ShikibetsuKamokuNaibuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property ShikibetsuKamokuNaibuID() As Integer
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiCFGenkinDotobutsuOutputShosai.ShikibetsuKamokuNaibuIDColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiCFGenkinDotobutsuOutputShosai' にある列 'ShikibetsuKamokuNaibuID' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiCFGenkinDotobutsuOutputShosai.ShikibetsuKamokuNaibuIDColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NChoseiInputKbn() As Object
+            Get
+                Return Me(Me.tableM_ZaiCFGenkinDotobutsuOutputShosai.ChoseiInputKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiCFGenkinDotobutsuOutputShosai.ChoseiInputKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property ChoseiInputKbn() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiCFGenkinDotobutsuOutputShosai.ChoseiInputKbnColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiCFGenkinDotobutsuOutputShosai' にある列 'ChoseiInputKbn' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiCFGenkinDotobutsuOutputShosai.ChoseiInputKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKagenKbn() As Object
+            Get
+                Return Me(Me.tableM_ZaiCFGenkinDotobutsuOutputShosai.KagenKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiCFGenkinDotobutsuOutputShosai.KagenKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KagenKbn() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiCFGenkinDotobutsuOutputShosai.KagenKbnColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiCFGenkinDotobutsuOutputShosai' にある列 'KagenKbn' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiCFGenkinDotobutsuOutputShosai.KagenKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NRowVersion() As Object
             Get
                 Return Me(Me.tableM_ZaiCFGenkinDotobutsuOutputShosai.RowVersionColumn.ColumnName)
@@ -820,6 +968,54 @@ Partial Public Class ZaiCFGenkinDotobutsuOutputShosaiData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetKishuKimatsuKbnNull()
             Me(Me.tableM_ZaiCFGenkinDotobutsuOutputShosai.KishuKimatsuKbnColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsShikibetsuKamokuKbnNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiCFGenkinDotobutsuOutputShosai.ShikibetsuKamokuKbnColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetShikibetsuKamokuKbnNull()
+            Me(Me.tableM_ZaiCFGenkinDotobutsuOutputShosai.ShikibetsuKamokuKbnColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsShikibetsuKamokuNaibuIDNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiCFGenkinDotobutsuOutputShosai.ShikibetsuKamokuNaibuIDColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetShikibetsuKamokuNaibuIDNull()
+            Me(Me.tableM_ZaiCFGenkinDotobutsuOutputShosai.ShikibetsuKamokuNaibuIDColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsChoseiInputKbnNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiCFGenkinDotobutsuOutputShosai.ChoseiInputKbnColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetChoseiInputKbnNull()
+            Me(Me.tableM_ZaiCFGenkinDotobutsuOutputShosai.ChoseiInputKbnColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKagenKbnNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiCFGenkinDotobutsuOutputShosai.KagenKbnColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKagenKbnNull()
+            Me(Me.tableM_ZaiCFGenkinDotobutsuOutputShosai.KagenKbnColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

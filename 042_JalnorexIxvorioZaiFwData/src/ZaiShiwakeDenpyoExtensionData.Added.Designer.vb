@@ -62,7 +62,7 @@ Partial Public Class ZaiShiwakeDenpyoExtensionData
             MyBase.Columns.Add(Me.columnUniqueKey)
             Me.columnSilinganKey = New Global.System.Data.DataColumn("SilinganKey", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSilinganKey)
-            Me.columnImageHash = New Global.System.Data.DataColumn("ImageHash", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnImageHash = New Global.System.Data.DataColumn("ImageHash", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnImageHash)
             Me.columnDenpyoDate = New Global.System.Data.DataColumn("DenpyoDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDenpyoDate)
@@ -294,10 +294,10 @@ Partial Public Class ZaiShiwakeDenpyoExtensionData
             End Set
         End Property
         
-        Public Property ImageHash() As Object
+        Public Property ImageHash() As Byte()
             Get
                 Try 
-                    Return CType(Me(Me.tableM_ZaiShiwakeDenpyoExtension.ImageHashColumn.ColumnName),Object)
+                    Return CType(Me(Me.tableM_ZaiShiwakeDenpyoExtension.ImageHashColumn.ColumnName),Byte())
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiShiwakeDenpyoExtension' にある列 'ImageHash' の値は DBNull です。", e)
                 End Try

@@ -26,7 +26,7 @@ Public Class ZaiFwYosoShikibetsuLogic
         ' Forecast classification rows are read for the office ID and the Komonsaki's NaibuID.
         Dim dac As ZaiYosoShikibetsuDac = New ZaiYosoShikibetsuDac()
         Dim JimushoID As String = UserContext.JimushoID
-        Dim NaibuID As String = UserContext.Komonsaki.NaibuID
+        Dim NaibuID As Integer = UserContext.Komonsaki.NaibuID
         ' DirectCast throws InvalidCastException if SelectInfo returns another type. A Nothing
         ' result passes through as Nothing.
         Return DirectCast(dac.SelectInfo(JimushoID, NaibuID, Nothing, Nothing, Nothing), ZaiYosoShikibetsuData)

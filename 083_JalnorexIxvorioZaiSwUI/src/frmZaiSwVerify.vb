@@ -124,7 +124,7 @@ Partial Public Class frmZaiSwVerify
 
 #Region "メンバ変数"
     '--納税義務免除の特例の消費税課税区分を格納するList(画面、グリッドで使用する)
-    Protected KazeiKbnKamotsuList As List(Of Integer)
+    Protected KazeiKbnKamotsuList As New List(Of Integer) From {45, 55, 65}
     '共通のデータ初期化
     '顧問先情報
     Private komonsakiInfoData As CmmKomonsakiInfoData
@@ -244,7 +244,7 @@ Partial Public Class frmZaiSwVerify
     ''' Declared without New, this list is Nothing until it is created, and calling a member on it
     ''' before then throws NullReferenceException.
     ''' </summary>
-    Private updateTsukisu As List(Of Integer)
+    Private updateTsukisu As New List(Of Integer)
 
     ''' <summary>
     ''' 金額入力コントロールデータ
@@ -274,8 +274,8 @@ Partial Public Class frmZaiSwVerify
     Private onHistoryData As ZaiHistoryData
 
     ''' <summary>処理されたすべての仕訳/Hys（OnAllの場合に使用）</summary>
-    Private allShiwakeData As ZaiShiwakeDenpyoData
-    Private allHistoryData As ZaiHistoryData
+    Private allShiwakeData As New ZaiShiwakeDenpyoData
+    Private allHistoryData As New ZaiHistoryData
 
     Private dbDateTime As DateTime
 
@@ -294,7 +294,7 @@ Partial Public Class frmZaiSwVerify
     Private tsukisuCalcLogicGW As New ZaiFwTsukisuCalcLogicGW
     Private seikyuKbnLogicGW As New ZaiFwSeikyuKbnLogicGW
     ' 金額分離仕訳ロジックゲートウェイ
-    Private zeigakuBunriGW As Fw2.UI.ServiceGateway.ZaiFw2ZeigakuShiwakeBunriLogicGW
+    Private zeigakuBunriGW As New Fw2.UI.ServiceGateway.ZaiFw2ZeigakuShiwakeBunriLogicGW
 
 #End Region
 

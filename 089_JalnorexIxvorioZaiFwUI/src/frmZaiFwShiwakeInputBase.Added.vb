@@ -46,6 +46,11 @@ Partial Public Class frmZaiFwShiwakeInputBase
             '過年度顧問先データの編集抑止
             m_IsPastNoEdit = ZaiFwUIUtil.CommonControl(UserContext).isPastNoEdit
 
+            '読込の進み具合(基底と派生画面のロードが ProgressValue で進め、ProgressClose で閉じます。
+            '画面の表示の時点で残っていれば閉じます)
+            If myProgress Is Nothing OrElse myProgress.IsDisposed Then myProgress = New Framework.UI.JalnorexProgressDialog()
+            myProgress.Show(Me)
+
             '基礎データ・ガイド
             GetCommonData()
             InitImplantGuide()
@@ -74,5 +79,10 @@ Partial Public Class frmZaiFwShiwakeInputBase
             Return Me.IsOptionLicence("VerR07")
         End Get
     End Property
+
+    ''' <summary>ロードの進み具合の画面が残っていれば、画面を表示した時点で閉じます</summary>
+    Private Sub frmZaiFwShiwakeInputBase_ShownCloseProgress(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
+        If myProgress IsNot Nothing AndAlso Not myProgress.IsDisposed AndAlso myProgress.Visible Then myProgress.Close()
+    End Sub
 
 End Class

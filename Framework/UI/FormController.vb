@@ -107,10 +107,28 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         End Function
 
         ''' <summary>画面ID の画面を生成します。見つからない場合は Nothing</summary>
-        Private Function CreateForm(ByVal formID As String) As FormBase
+        <ThreadStatic> Private Shared t_OpeningUserContext As UserContextData
+
+        ''' <summary>
+        ''' 画面を開いている間、開く元の画面のユーザーコンテキスト(FormBase の生成時に受け取ります。
+        ''' 画面の部品の初期設定(InitializeComponent)で動く処理がユーザーコンテキストを読むため)
+        ''' </summary>
+        Friend Shared ReadOnly Property OpeningUserContext As UserContextData
+            Get
+                Return t_OpeningUserContext
+            End Get
+        End Property
+
+        Private Function CreateForm(ByVal formID As String, ByVal parent As Form) As FormBase
             Dim t As Type = FindFormType(formID)
             If t Is Nothing Then Return Nothing
-            Return TryCast(Activator.CreateInstance(t), FormBase)
+            Dim parentBase As FormBase = TryCast(parent, FormBase)
+            t_OpeningUserContext = If(parentBase Is Nothing, Nothing, parentBase.UserContext)
+            Try
+                Return TryCast(Activator.CreateInstance(t), FormBase)
+            Finally
+                t_OpeningUserContext = Nothing
+            End Try
         End Function
 
         Private Function FindNode(ByVal form As Form) As FormNode
@@ -146,7 +164,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         End Sub
 
         Private Function ShowForm(ByVal formID As String, ByVal parent As Form, ByVal holder As DataHolder) As FormBase
-            Dim child As FormBase = CreateForm(formID)
+            Dim child As FormBase = CreateForm(formID, parent)
             If child Is Nothing Then
                 MessageBox.Show(String.Format("画面 {0} を開けません。", formID), "画面", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return Nothing

@@ -31,8 +31,8 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
 
         ''' <summary>利用者情報</summary>
         Public Property UserContext As UserContextData
-        ''' <summary>出力情報（編集クラス名と帳票データ）</summary>
-        Public Property OutputInfo As OutputInfoItem
+        ''' <summary>出力情報（編集クラス名と帳票データ）。サブレポートは作られたときの空の出力情報に Customize を受け取ります</summary>
+        Public Property OutputInfo As OutputInfoItem = New OutputInfoItem()
         ''' <summary>交互色（奇数行）</summary>
         Public Property KougoColor1 As Color = Color.Transparent
         ''' <summary>交互色（偶数行）</summary>

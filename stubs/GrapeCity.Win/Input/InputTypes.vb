@@ -732,6 +732,15 @@ Namespace GrapeCity.Win.Input
     Public Class EditBase
         Inherits System.Windows.Forms.TextBox
         Private validatingNow As Boolean
+        ''' <summary>The box's IME mode (Mono's TextBoxBase has no ImeModeBase: derived editors set it here).</summary>
+        Protected Shadows Property ImeModeBase As ImeMode
+            Get
+                Return Me.ImeMode
+            End Get
+            Set(value As ImeMode)
+                Me.ImeMode = value
+            End Set
+        End Property
         ''' <summary>The box's own right-click menu with the edit commands (callers add their items to it).</summary>
         Public Sub New()
             MyBase.New()

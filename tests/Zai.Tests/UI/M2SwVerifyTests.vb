@@ -46,6 +46,48 @@ Namespace UI
             Assert.True(listedPasses, "the listed code " & listed & " was refused")
         End Sub
 
+        ''' <summary>
+        ''' Choosing the month to verify loads that month's vouchers into the screen (SelectVerifyTsuki): a voucher
+        ''' written in May 2026 (the seeded fiscal year's 2nd month) is among the vouchers shown and counted.
+        ''' </summary>
+        <Fact>
+        Public Sub ChoosingTheMonthLoadsItsVouchers()
+            Dim ds As New ZaiShiwakeDenpyoData()
+            Dim row = ds.M_ZaiShiwakeDenpyo.NewM_ZaiShiwakeDenpyoRow()
+            row.JimushoID = "0001" : row.NaibuID = 1 : row.SerialNumber = 9831 : row.DeleteKbn = False : row.KessanKbn = "0"
+            row.DenpyoDate = New Date(2026, 5, 12) : row.KariKamokuNaibuID = 7 : row.KashiKamokuNaibuID = 1
+            row.KariKazeiKbn = 0 : row.KashiKazeiKbn = 0 : row.KariZeiritsuKbn = "0" : row.KashiZeiritsuKbn = "0"
+            row.KariInputKbn = "0" : row.KashiInputKbn = "0" : row.Kingaku = 5432 : row.Tekiyo = "verify"
+            ds.M_ZaiShiwakeDenpyo.AddM_ZaiShiwakeDenpyoRow(row)
+            Call New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiShiwakeDenpyoDac().InsertInfo(ds, UserID:="zai01")
+
+            Dim shown As Decimal() = Nothing
+            Dim count As String = Nothing
+            Dim failure As String = ui.Run(Function()
+                                               Dim menu As frmZaiFwMenu = Program.CreateMenu()
+                                               Dim f As New frmZaiSwVerify()
+                                               Try
+                                                   f.UserContext = menu.UserContext
+                                                   f.Show()
+                                                   Application.DoEvents()
+                                                   CType(f.Controls.Find("uclVerifyTsuki", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 5
+                                                   GetType(frmZaiSwVerify).GetMethod("SelectVerifyTsuki", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
+                                                   Dim rows = CType(GetType(frmZaiSwVerify).GetField("rowShiwakeDenpyo", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), ZaiShiwakeDenpyoData.M_ZaiShiwakeDenpyoRow())
+                                                   shown = rows.Select(Function(r) r.Kingaku).ToArray()
+                                                   count = f.Controls.Find("lblDenpyoMaisu", True).Single().Text
+                                                   Return Nothing
+                                               Finally
+                                                   f.Close()
+                                                   f.Dispose()
+                                                   menu.Close()
+                                                   menu.Dispose()
+                                               End Try
+                                           End Function, TimeSpan.FromSeconds(90))
+            Assert.True(failure Is Nothing, failure)
+            Assert.Contains(5432D, shown)
+            Assert.Equal(shown.Length.ToString(), count)
+        End Sub
+
     End Class
 
 End Namespace

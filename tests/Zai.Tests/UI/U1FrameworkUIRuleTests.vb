@@ -1,11 +1,14 @@
 Imports Infragistics.Win.UltraWinTree
+Imports Jalnorex.Ixvorio.Framework.Data
 Imports Jalnorex.Ixvorio.Framework.UI
 
 ''' <summary>
 ''' Rules of the framework screens that jobs rest on (U1, session 4):
 ''' the tree input screen's [次へ] tells the shown page before it moves (003's basic-info and summary pages validate
-''' there, and a page that keeps an input error is not left), and a multi-row list's UpdateData puts the edited
-''' cells into its data before the screen reads them (019's tax-rate replacement reads the table right after it).
+''' there, and a page that keeps an input error is not left), a multi-row list's UpdateData puts the edited
+''' cells into its data before the screen reads them (019's tax-rate replacement reads the table right after it),
+''' and a screen opened through FormController already has its opener's user context while it is being built
+''' (Designer settings fire handlers that read it: 083's verify and check-list screens).
 ''' Each case runs on the UI thread of a MenuThread.
 ''' </summary>
 Public Class U1FrameworkUIRuleTests
@@ -65,6 +68,26 @@ Public Class U1FrameworkUIRuleTests
         Assert.Equal(250D, stored)
     End Sub
 
+    <Fact>
+    Public Sub ScreenHasTheOpenersContextWhileItIsBuilt()
+        Dim opener As UserContextData = Nothing
+        Dim atBuild As UserContextData = Nothing
+        OnUiThread(Sub()
+                       Using parent As New U1ContextTestOpener() With {.UserContext = New UserContextData() With {.JimushoID = "0001"}}
+                           parent.Show()
+                           opener = parent.UserContext
+                           U1ContextTestScreen.ContextAtBuild = Nothing
+                           FormController.Instance.Open(NameOf(U1ContextTestScreen), parent, Nothing)
+                           atBuild = U1ContextTestScreen.ContextAtBuild
+                           For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) TypeOf x Is U1ContextTestScreen).ToArray()
+                               f.Close()
+                           Next
+                       End Using
+                   End Sub)
+        Assert.NotNull(atBuild)
+        Assert.Same(opener, atBuild)
+    End Sub
+
     Private Sub OnUiThread(body As Action)
         Dim failure As String = ui.Run(Function()
                                            body()
@@ -112,4 +135,20 @@ End Class
 
 Public Class U1TreeTestPage2
     Inherits TreePageBase2
+End Class
+
+Public Class U1ContextTestOpener
+    Inherits FormBase
+End Class
+
+''' <summary>A screen that reads its user context while it is built, as a Designer-fired handler does.</summary>
+Public Class U1ContextTestScreen
+    Inherits FormBase
+
+    Public Shared Property ContextAtBuild As UserContextData
+
+    Public Sub New()
+        MyBase.New()
+        ContextAtBuild = Me.UserContext
+    End Sub
 End Class
