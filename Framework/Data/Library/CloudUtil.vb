@@ -17,8 +17,14 @@ Namespace Jalnorex.Ixvorio.Framework.Library
         ''' <summary>クラウドの保存場所のファイルを一時フォルダーへ取り寄せ、そのパスを返します</summary>
         ''' <param name="filePath">プログラムの見るファイルのパス</param>
         Public Function FileDownload(ByVal filePath As String) As String
+            Return FileDownload(filePath, Path.Combine(Path.GetTempPath(), Path.GetFileName(filePath)))
+        End Function
+
+        ''' <summary>クラウドの保存場所のファイルを指定の手元のパス(キャッシュ)へ取り寄せ、そのパスを返します</summary>
+        ''' <param name="filePath">プログラムの見るファイルのパス</param>
+        ''' <param name="localPath">取り寄せ先のパス</param>
+        Public Function FileDownload(ByVal filePath As String, ByVal localPath As String) As String
             Dim source As String = CloudPath(filePath)
-            Dim localPath As String = Path.Combine(Path.GetTempPath(), Path.GetFileName(filePath))
             If Not String.Equals(Path.GetFullPath(source), Path.GetFullPath(localPath), StringComparison.OrdinalIgnoreCase) Then
                 File.Copy(source, localPath, True)
             End If
