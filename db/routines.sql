@@ -3110,8 +3110,9 @@ SELECT @No AS DenpyoKanriNumber;
 GO
 
 -- UP_ZaiSpSetSiwakeNumbering: renumbers the live vouchers (M_ZaiShiwakeDenpyo, DeleteKbn 0) of the months @FromTsuki-@ToTsuki
--- of the year @KiKbn (UF_ZaiFwGetTsukiInfo: 1 the current year, 0 the next one, whose months may come as 14-16; month 13 the
--- settlement vouchers). The lines that shared a voucher number in a month keep sharing their new one. Numbers run from
+-- of the year @KiKbn (UF_ZaiFwGetTsukiInfo: 1 the current year, 0 the next one; the months are calendar months, Tsuki, as the
+-- screens' month editors give them, 13 the settlement vouchers; the range runs in the year's order, from the From month's
+-- Tsukisu to the To month's). The lines that shared a voucher number in a month keep sharing their new one. Numbers run from
 -- @StartNo: anew in each month (@NumberingShiteiKbn '0') or on through the months ('1'), in the months' entry order
 -- (@NumberingOrderKbn '0': month, then the first InputSortNumber) or by date ('1': month when numbered per month, then the
 -- first DenpyoDate, then the first InputSortNumber). LastUpdateUserID/LastUpdateTime record the change.
@@ -3138,8 +3139,8 @@ UPDATE D
                   FROM M_ZaiShiwakeDenpyo AS D0
                   JOIN UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS T
                     ON T.KiKbn = CAST(@KiKbn AS int)
-                   AND T.Tsukisu BETWEEN CASE WHEN CAST(@KiKbn AS int) = 0 AND @FromTsuki > 13 THEN @FromTsuki - 13 ELSE @FromTsuki END
-                                     AND CASE WHEN CAST(@KiKbn AS int) = 0 AND @ToTsuki > 13 THEN @ToTsuki - 13 ELSE @ToTsuki END
+                   AND T.Tsukisu BETWEEN (SELECT F.Tsukisu FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS F WHERE F.KiKbn = CAST(@KiKbn AS int) AND F.Tsuki = @FromTsuki)
+                                     AND (SELECT E.Tsukisu FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS E WHERE E.KiKbn = CAST(@KiKbn AS int) AND E.Tsuki = @ToTsuki)
                    AND CAST(D0.DenpyoDate AS datetime) BETWEEN T.KikanFrom AND T.KikanTo
                    AND ((T.Tsukisu = 13 AND D0.KessanKbn = '2') OR (T.Tsukisu <> 13 AND ISNULL(D0.KessanKbn, '0') <> '2'))
                  WHERE D0.JimushoID = @JimushoID AND D0.NaibuID = @NaibuID AND D0.DeleteKbn = 0
@@ -3174,8 +3175,8 @@ UPDATE D
   FROM M_ZaiShiwakeDenpyo AS D
   JOIN UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS T
     ON T.KiKbn = CAST(@KiKbn AS int)
-   AND T.Tsukisu BETWEEN CASE WHEN CAST(@KiKbn AS int) = 0 AND @FromTsuki > 13 THEN @FromTsuki - 13 ELSE @FromTsuki END
-                     AND CASE WHEN CAST(@KiKbn AS int) = 0 AND @ToTsuki > 13 THEN @ToTsuki - 13 ELSE @ToTsuki END
+   AND T.Tsukisu BETWEEN (SELECT F.Tsukisu FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS F WHERE F.KiKbn = CAST(@KiKbn AS int) AND F.Tsuki = @FromTsuki)
+                     AND (SELECT E.Tsukisu FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS E WHERE E.KiKbn = CAST(@KiKbn AS int) AND E.Tsuki = @ToTsuki)
    AND CAST(D.DenpyoDate AS datetime) BETWEEN T.KikanFrom AND T.KikanTo
    AND ((T.Tsukisu = 13 AND D.KessanKbn = '2') OR (T.Tsukisu <> 13 AND ISNULL(D.KessanKbn, '0') <> '2'))
   JOIN M_ZaiKanjoKamoku AS KariK ON KariK.JimushoID = D.JimushoID AND KariK.NaibuID = D.NaibuID AND KariK.KamokuNaibuID = D.KariKamokuNaibuID

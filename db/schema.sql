@@ -8,7 +8,7 @@
 -- takes the columns its SQL names. RowVersion columns are timestamp. Columns that the DACs' SQL names
 -- and the typed DataSets lack are added from the SQL (before RowVersion), typed as the same column
 -- elsewhere in this file or by its name.
--- V_* are views in the original database; here they are plain tables.
+-- V_* are views in the original database; here they are plain tables (V_ZaiShiwakeDenpyoOutput and V_ZaiShiwakeDenpyoInput, at the end, views).
 
 -- M_CmmKomonsakiEarlyShohizeiInfo: typed DataSet CmmKomonsakiEarlyShohizeiInfoData.Designer.vb
 CREATE TABLE [M_CmmKomonsakiEarlyShohizeiInfo] (
@@ -461,6 +461,7 @@ CREATE TABLE [M_FwkReportList] (
     [GroupCode] nvarchar(20) NULL,
     [ClassName1] nvarchar(100) NULL,
     [FormName] nvarchar(100) NULL,
+    [IsActiveReports] bit NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -1275,95 +1276,6 @@ CREATE TABLE [T_ZaiTodayInvoiceInfo] (
     CONSTRAINT [PK_T_ZaiTodayInvoiceInfo] PRIMARY KEY ([RegistratedNumber], [UpdateDate])
 );
 
--- V_ZaiShiwakeDenpyoInput: columns from the SQL of VZaiShiwakeDenpyoInputDac.vb (view in the original database; a table here)
-CREATE TABLE [V_ZaiShiwakeDenpyoInput] (
-    [JimushoID] nvarchar(20) NULL,
-    [NaibuID] int NULL,
-    [SerialNumber] int NULL,
-    [DeleteKbn] bit NULL,
-    [KessanKbn] nvarchar(2) NULL,
-    [NaibuTorihikiKbn] bit NULL,
-    [InputSortNumber] int NULL,
-    [DenpyoNumber] int NULL,
-    [DenpyoDate] datetime NULL,
-    [KariKamokuNaibuID] int NULL,
-    [KariHojoNaibuID] int NULL,
-    [KariBumonNaibuID] int NULL,
-    [KariKingaku] decimal(15,0) NULL,
-    [KariInputKbn] nvarchar(2) NULL,
-    [KariZeiritsuKbn] nvarchar(2) NULL,
-    [KariKazeiKbn] int NULL,
-    [KariSeikyuKbn] nvarchar(2) NULL,
-    [KashiKamokuNaibuID] int NULL,
-    [KashiHojoNaibuID] int NULL,
-    [KashiBumonNaibuID] int NULL,
-    [KashiKingaku] decimal(15,0) NULL,
-    [KashiInputKbn] nvarchar(2) NULL,
-    [KashiZeiritsuKbn] nvarchar(2) NULL,
-    [KashiKazeiKbn] int NULL,
-    [KashiSeikyuKbn] nvarchar(2) NULL,
-    [Kingaku] decimal(15,0) NULL,
-    [Tekiyo] nvarchar(400) NULL,
-    [KakuninMarkNaibuID] int NULL,
-    [InputStyleKbn] nvarchar(2) NULL,
-    [ModeKbn] nvarchar(2) NULL,
-    [RowVersion] timestamp NULL,
-    [LastUpdateUserID] nvarchar(20) NULL,
-    [LastUpdateTime] datetime NULL,
-    [KariSearchCode] int NULL,
-    [KashiSearchCode] int NULL,
-    [KariKamokuCode] int NULL,
-    [KariKamokuCodeChar] nvarchar(100) NULL,
-    [KariKamokuName] nvarchar(100) NULL,
-    [KariHyojiName] nvarchar(100) NULL,
-    [KariHojoShiyoKbn] bit NULL,
-    [KariHojoCode] nvarchar(20) NULL,
-    [KariHojoName] nvarchar(100) NULL,
-    [KariHojoHyojiName] nvarchar(100) NULL,
-    [KariBumonCode] nvarchar(20) NULL,
-    [KariBumonName] nvarchar(100) NULL,
-    [KariInputKbnName1] nvarchar(100) NULL,
-    [KariInputKbnName2] nvarchar(100) NULL,
-    [KariInputKbnName3] nvarchar(100) NULL,
-    [KariZeiritsu] decimal(9,4) NULL,
-    [KariZeiritsuName] nvarchar(100) NULL,
-    [KariKazeiKbnName1] nvarchar(100) NULL,
-    [KariKazeiKbnName2] nvarchar(100) NULL,
-    [KariKazeiYukoKbn] nvarchar(2) NULL,
-    [KariSeikyuYukoKbn] nvarchar(2) NULL,
-    [KariSeikyuKbnCode] int NULL,
-    [KariSeikyuKbnName] nvarchar(100) NULL,
-    [KariSeikyuKbnName2] nvarchar(100) NULL,
-    [KariSeikyuKbnName3] nvarchar(100) NULL,
-    [KashiKamokuCode] int NULL,
-    [KashiKamokuCodeChar] nvarchar(100) NULL,
-    [KashiKamokuName] nvarchar(100) NULL,
-    [KashiHyojiName] nvarchar(100) NULL,
-    [KashiHojoShiyoKbn] bit NULL,
-    [KashiHojoCode] nvarchar(20) NULL,
-    [KashiHojoName] nvarchar(100) NULL,
-    [KashiHojoHyojiName] nvarchar(100) NULL,
-    [KashiBumonCode] nvarchar(20) NULL,
-    [KashiBumonName] nvarchar(100) NULL,
-    [KashiInputKbnName1] nvarchar(100) NULL,
-    [KashiInputKbnName2] nvarchar(100) NULL,
-    [KashiInputKbnName3] nvarchar(100) NULL,
-    [KashiZeiritsu] decimal(9,4) NULL,
-    [KashiZeiritsuName] nvarchar(100) NULL,
-    [KashiKazeiKbnName1] nvarchar(100) NULL,
-    [KashiKazeiKbnName2] nvarchar(100) NULL,
-    [KashiKazeiYukoKbn] nvarchar(2) NULL,
-    [KashiSeikyuYukoKbn] nvarchar(2) NULL,
-    [KashiSeikyuKbnCode] int NULL,
-    [KashiSeikyuKbnName] nvarchar(100) NULL,
-    [KashiSeikyuKbnName2] nvarchar(100) NULL,
-    [KashiSeikyuKbnName3] nvarchar(100) NULL,
-    [FusenTitle] nvarchar(100) NULL,
-    [FusenText] nvarchar(400) NULL,
-    [FusenColorKbn] nvarchar(2) NULL,
-    [ZeikomiKingaku] decimal(15,0) NULL
-);
-
 -- ===== Other tables read or written by the SQL of 007 Zai.Fw.DataAccess =====
 
 -- M_CmmIkoChukiMapInitial: columns from the SQL of CmmIkoChukiMapInitialDac.vb
@@ -2165,6 +2077,7 @@ CREATE TABLE [M_ZaiCFSagakuCheck] (
     [JimushoID] nvarchar(20) NULL,
     [Renban] int NULL,
     [ChoseiInputKbn] nvarchar(2) NULL,
+    [ShikibetsuKamokuKbn] nvarchar(2) NULL,
     [ShikibetsuKamokuNaibuID] int NULL,
     [KagenKbn] nvarchar(2) NULL,
     [KishuKimatsuKbn] nvarchar(2) NULL,
@@ -3460,7 +3373,7 @@ CREATE TABLE [M_ZaiKbnNameInfo] (
     [ZeiritsuInputNo] nvarchar(20) NULL,
     [KikanFrom] nvarchar(100) NULL,
     [KikanTo] nvarchar(100) NULL,
-    [KbnNameID] nvarchar(20) NOT NULL,
+    [KbnNameID] int NOT NULL,
     [KbnName] nvarchar(100) NULL,
     [MidashiCFKamokuNaibuID] int NULL,
     [BunsekiKbn] nvarchar(2) NULL,
@@ -5364,25 +5277,6 @@ CREATE TABLE [V_ZaiShiwakeDenpyoInputBase] (
     [SerialNumber] int NULL
 );
 
--- V_ZaiShiwakeDenpyoOutput: columns from the SQL of VZaiShiwakeDenpyoOutputDac.vb (view in the original database; a table here)
-CREATE TABLE [V_ZaiShiwakeDenpyoOutput] (
-    [JimushoID] nvarchar(20) NULL,
-    [NaibuID] int NULL,
-    [SerialNumber] int NULL,
-    [Kingaku] decimal(15,0) NULL,
-    [DeleteKbn] bit NULL,
-    [KessanKbn] nvarchar(2) NULL,
-    [InputSortNumber] int NULL,
-    [DenpyoDate] datetime NULL,
-    [KariKamokuNaibuID] int NULL,
-    [KashiKamokuNaibuID] int NULL,
-    [KariKamokuCodeChar] nvarchar(100) NULL,
-    [KashiKamokuCodeChar] nvarchar(100) NULL,
-    [KariKazeiKbn] int NULL,
-    [KashiKazeiKbn] int NULL,
-    [DenpyoNumber] int NULL
-);
-
 -- V_ZaiShiwakeDenpyoOutputBase: columns from the SQL of VZaiShiwakeDenpyoOutputBaseDac.vb (view in the original database; a table here)
 CREATE TABLE [V_ZaiShiwakeDenpyoOutputBase] (
     [JimushoID] nvarchar(20) NULL,
@@ -5489,3 +5383,101 @@ CREATE TABLE [T_ShzJigyoKazei2005] (
     [JimushoID] nvarchar(20) NOT NULL,
     [NaibuID] int NOT NULL
 );
+
+GO
+-- V_ZaiShiwakeDenpyoOutput: the vouchers as the output readers take them (007 VZaiShiwakeDenpyoOutputDac, 024
+-- ZaiFw2ShiwakeDenpyoDac, 025 ZaiSwNikkeiHyoDac, 012 ZaiKsKessanHokokushoDac, 031 ZaiFw2DenpyoSearchLogic, 051 Hj totals):
+-- a view here too, over M_ZaiShiwakeDenpyo with the codes and names of each side's account, sub-account and department
+-- (the columns of VZaiShiwakeDenpyoData that come from those masters). The typed set's other columns (tax and invoice
+-- names, output amounts, notes) are not in it: how the original view derived them is not in the code.
+CREATE VIEW V_ZaiShiwakeDenpyoOutput AS
+SELECT D.*,
+       RK.KamokuCode AS KariKamokuCode, RK.KamokuCodeChar AS KariKamokuCodeChar, RK.KamokuName AS KariKamokuName,
+       RK.HyojiName AS KariHyojiName, RK.YosoKbn AS KariYosoKbn, RK.KariKashiKbn AS KariKariKashiKbn, RK.TotalSeifuKbn AS KariTotalSeifuKbn,
+       RH.HojoCode AS KariHojoCode, RH.HojoName AS KariHojoName, RH.HyojiName AS KariHojoHyojiName,
+       RB.BumonCode AS KariBumonCode, RB.BumonName AS KariBumonName,
+       SK.KamokuCode AS KashiKamokuCode, SK.KamokuCodeChar AS KashiKamokuCodeChar, SK.KamokuName AS KashiKamokuName,
+       SK.HyojiName AS KashiHyojiName, SK.YosoKbn AS KashiYosoKbn, SK.KariKashiKbn AS KashiKariKashiKbn, SK.TotalSeifuKbn AS KashiTotalSeifuKbn,
+       SH.HojoCode AS KashiHojoCode, SH.HojoName AS KashiHojoName, SH.HyojiName AS KashiHojoHyojiName,
+       SB.BumonCode AS KashiBumonCode, SB.BumonName AS KashiBumonName
+  FROM M_ZaiShiwakeDenpyo AS D
+  LEFT JOIN M_ZaiKanjoKamoku AS RK ON RK.JimushoID = D.JimushoID AND RK.NaibuID = D.NaibuID AND RK.KamokuNaibuID = D.KariKamokuNaibuID
+  LEFT JOIN M_ZaiHojoKamoku AS RH ON RH.JimushoID = D.JimushoID AND RH.NaibuID = D.NaibuID AND RH.KamokuNaibuID = D.KariKamokuNaibuID
+                              AND RH.HojoNaibuID = D.KariHojoNaibuID
+  LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS RB ON RB.JimushoID = D.JimushoID AND RB.NaibuID = D.NaibuID AND RB.BumonNaibuID = D.KariBumonNaibuID
+  LEFT JOIN M_ZaiKanjoKamoku AS SK ON SK.JimushoID = D.JimushoID AND SK.NaibuID = D.NaibuID AND SK.KamokuNaibuID = D.KashiKamokuNaibuID
+  LEFT JOIN M_ZaiHojoKamoku AS SH ON SH.JimushoID = D.JimushoID AND SH.NaibuID = D.NaibuID AND SH.KamokuNaibuID = D.KashiKamokuNaibuID
+                              AND SH.HojoNaibuID = D.KashiHojoNaibuID
+  LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS SB ON SB.JimushoID = D.JimushoID AND SB.NaibuID = D.NaibuID AND SB.BumonNaibuID = D.KashiBumonNaibuID
+GO
+
+GO
+-- V_ZaiShiwakeDenpyoInput: the vouchers as the input-side readers take them (007 VZaiShiwakeDenpyoInputDac, 024
+-- ZaiFw2VShiwakeDenpyoDac, 025 ZaiSwShiwakeDenpyoViewDac, 031 ZaiFw2DenpyoSearchLogic, 037 ZaiSpHonshitenResultDac, 011
+-- ZaiFtSharedImportDac): a view here too, as V_ZaiShiwakeDenpyoOutput, with the columns it had as a table. Each side's account
+-- code/char/name/display name/sub-account use, sub-account code/names and department code/name come from those masters;
+-- the other derived columns (KariSearchCode, KashiSearchCode, KariInputKbnName1, KariInputKbnName2, KariInputKbnName3, KariZeiritsu, KariZeiritsuName, KariKazeiKbnName1, KariKazeiKbnName2, KariKazeiYukoKbn, KariSeikyuYukoKbn, KariSeikyuKbnCode, KariSeikyuKbnName, KariSeikyuKbnName2, KariSeikyuKbnName3, KashiInputKbnName1, KashiInputKbnName2, KashiInputKbnName3, KashiZeiritsu, KashiZeiritsuName, KashiKazeiKbnName1, KashiKazeiKbnName2, KashiKazeiYukoKbn, KashiSeikyuYukoKbn, KashiSeikyuKbnCode, KashiSeikyuKbnName, KashiSeikyuKbnName2, KashiSeikyuKbnName3, FusenTitle, FusenText, FusenColorKbn, ZeikomiKingaku) are NULL: how the original view derived them is not in the code.
+CREATE VIEW V_ZaiShiwakeDenpyoInput AS
+SELECT D.*,
+       CAST(NULL AS int) AS KariSearchCode,
+       CAST(NULL AS int) AS KashiSearchCode,
+       RK.KamokuCode AS KariKamokuCode,
+       RK.KamokuCodeChar AS KariKamokuCodeChar,
+       RK.KamokuName AS KariKamokuName,
+       RK.HyojiName AS KariHyojiName,
+       RK.HojoShiyoKbn AS KariHojoShiyoKbn,
+       RH.HojoCode AS KariHojoCode,
+       RH.HojoName AS KariHojoName,
+       RH.HyojiName AS KariHojoHyojiName,
+       RB.BumonCode AS KariBumonCode,
+       RB.BumonName AS KariBumonName,
+       CAST(NULL AS nvarchar(100)) AS KariInputKbnName1,
+       CAST(NULL AS nvarchar(100)) AS KariInputKbnName2,
+       CAST(NULL AS nvarchar(100)) AS KariInputKbnName3,
+       CAST(NULL AS decimal(9,4)) AS KariZeiritsu,
+       CAST(NULL AS nvarchar(100)) AS KariZeiritsuName,
+       CAST(NULL AS nvarchar(100)) AS KariKazeiKbnName1,
+       CAST(NULL AS nvarchar(100)) AS KariKazeiKbnName2,
+       CAST(NULL AS nvarchar(2)) AS KariKazeiYukoKbn,
+       CAST(NULL AS nvarchar(2)) AS KariSeikyuYukoKbn,
+       CAST(NULL AS int) AS KariSeikyuKbnCode,
+       CAST(NULL AS nvarchar(100)) AS KariSeikyuKbnName,
+       CAST(NULL AS nvarchar(100)) AS KariSeikyuKbnName2,
+       CAST(NULL AS nvarchar(100)) AS KariSeikyuKbnName3,
+       SK.KamokuCode AS KashiKamokuCode,
+       SK.KamokuCodeChar AS KashiKamokuCodeChar,
+       SK.KamokuName AS KashiKamokuName,
+       SK.HyojiName AS KashiHyojiName,
+       SK.HojoShiyoKbn AS KashiHojoShiyoKbn,
+       SH.HojoCode AS KashiHojoCode,
+       SH.HojoName AS KashiHojoName,
+       SH.HyojiName AS KashiHojoHyojiName,
+       SB.BumonCode AS KashiBumonCode,
+       SB.BumonName AS KashiBumonName,
+       CAST(NULL AS nvarchar(100)) AS KashiInputKbnName1,
+       CAST(NULL AS nvarchar(100)) AS KashiInputKbnName2,
+       CAST(NULL AS nvarchar(100)) AS KashiInputKbnName3,
+       CAST(NULL AS decimal(9,4)) AS KashiZeiritsu,
+       CAST(NULL AS nvarchar(100)) AS KashiZeiritsuName,
+       CAST(NULL AS nvarchar(100)) AS KashiKazeiKbnName1,
+       CAST(NULL AS nvarchar(100)) AS KashiKazeiKbnName2,
+       CAST(NULL AS nvarchar(2)) AS KashiKazeiYukoKbn,
+       CAST(NULL AS nvarchar(2)) AS KashiSeikyuYukoKbn,
+       CAST(NULL AS int) AS KashiSeikyuKbnCode,
+       CAST(NULL AS nvarchar(100)) AS KashiSeikyuKbnName,
+       CAST(NULL AS nvarchar(100)) AS KashiSeikyuKbnName2,
+       CAST(NULL AS nvarchar(100)) AS KashiSeikyuKbnName3,
+       CAST(NULL AS nvarchar(100)) AS FusenTitle,
+       CAST(NULL AS nvarchar(400)) AS FusenText,
+       CAST(NULL AS nvarchar(2)) AS FusenColorKbn,
+       CAST(NULL AS decimal(15,0)) AS ZeikomiKingaku
+  FROM M_ZaiShiwakeDenpyo AS D
+  LEFT JOIN M_ZaiKanjoKamoku AS RK ON RK.JimushoID = D.JimushoID AND RK.NaibuID = D.NaibuID AND RK.KamokuNaibuID = D.KariKamokuNaibuID
+  LEFT JOIN M_ZaiHojoKamoku AS RH ON RH.JimushoID = D.JimushoID AND RH.NaibuID = D.NaibuID AND RH.KamokuNaibuID = D.KariKamokuNaibuID
+                              AND RH.HojoNaibuID = D.KariHojoNaibuID
+  LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS RB ON RB.JimushoID = D.JimushoID AND RB.NaibuID = D.NaibuID AND RB.BumonNaibuID = D.KariBumonNaibuID
+  LEFT JOIN M_ZaiKanjoKamoku AS SK ON SK.JimushoID = D.JimushoID AND SK.NaibuID = D.NaibuID AND SK.KamokuNaibuID = D.KashiKamokuNaibuID
+  LEFT JOIN M_ZaiHojoKamoku AS SH ON SH.JimushoID = D.JimushoID AND SH.NaibuID = D.NaibuID AND SH.KamokuNaibuID = D.KashiKamokuNaibuID
+                              AND SH.HojoNaibuID = D.KashiHojoNaibuID
+  LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS SB ON SB.JimushoID = D.JimushoID AND SB.NaibuID = D.NaibuID AND SB.BumonNaibuID = D.KashiBumonNaibuID
+GO

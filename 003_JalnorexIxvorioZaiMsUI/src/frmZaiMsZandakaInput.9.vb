@@ -700,6 +700,13 @@ Partial Public Class frmZaiMsZandakaInput
     ''' </summary>
     ''' <remarks></remarks>
     Private Function SetActiveCellHorizontal(ByVal x As Integer, ByVal y As Integer, ByVal isFoward As Boolean) As Boolean
+        Return SetActiveCellHorizontal(Me.shtKamokuZandakaRengetsu, 15, x, y, isFoward)
+    End Function
+
+    ''' <summary>
+    ''' [機能]シートのアクティブ・セルの設定を行います。入力列は 2～lastColumn です。
+    ''' </summary>
+    Private Function SetActiveCellHorizontal(ByVal sheet As Jalnorex.Ixvorio.Framework.UI.JalnorexSheetEx, ByVal lastColumn As Integer, ByVal x As Integer, ByVal y As Integer, ByVal isFoward As Boolean) As Boolean
         Dim xStart As Integer
         Dim xEnd As Integer
         Dim yEnd As Integer
@@ -709,33 +716,33 @@ Partial Public Class frmZaiMsZandakaInput
 
         If isFoward Then
             signal = +1
-            xStart = 15
-            yEnd = Me.shtKamokuZandakaRengetsu.MaxRows - 1
+            xStart = lastColumn
+            yEnd = sheet.MaxRows - 1
             xEnd = 2
         Else
             signal = -1
             xStart = 2
             yEnd = 0
-            xEnd = 15
+            xEnd = lastColumn
         End If
 
 
-        ' Starts one cell past x. Forward scans right to column 15, then wraps to column 2 of the
-        ' next row, down to the last row. Backward scans left to column 2, then wraps to column 15
+        ' Starts one cell past x. Forward scans right to the last column, then wraps to column 2 of the
+        ' next row, down to the last row. Backward scans left to column 2, then wraps to the last column
         ' of the previous row, up to row 0.
         x = x + signal
 
         For y2 = y To yEnd Step signal
             ' Hidden rows, such as row 0, are skipped.
-            If Not Me.shtKamokuZandakaRengetsu.Rows(y2).Hidden Then
+            If Not sheet.Rows(y2).Hidden Then
                 For x2 = x To xStart Step signal
-                    If Not Me.shtKamokuZandakaRengetsu.Item(x2, y2).Lock Then
-                        Me.shtKamokuZandakaRengetsu.ActivePosition = New GrapeCity.Win.ElTabelle.Position(x2, y2)
+                    If Not sheet.Item(x2, y2).Lock Then
+                        sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(x2, y2)
                         Return True
                     End If
                 Next
             End If
-            ' Later rows start from the wrap column. Going forward from x = 15, x + 1 is 16, so
+            ' Later rows start from the wrap column. Going forward from the last column, x + 1 is past it, so
             ' the inner loop is empty and the search continues on the next row.
             x = xEnd
         Next

@@ -196,10 +196,10 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                 ' Leaves the buffer at length 0, so the test below adds no leading " AND ".
                 buffer.Append(String.Empty)
             End If
-            ' Clients whose gyoshu is not Somoka never see the consecutive-month P&L
+            ' Clients whose gyoshu is not Ippan never see the consecutive-month P&L
             ' reservation. Combined with the IN list, the result is "YoyakuGroupCode IN (...)
             ' AND YoyakuGroupCode <> 'KbRengetsuSonnekihyo'".
-            If Me.KomonsakiGyoshu <> ZaiFw2BasicInfoUtility.GyoshuType.Somoka Then
+            If Me.KomonsakiGyoshu <> ZaiFw2BasicInfoUtility.GyoshuType.Ippan Then
                 If 0 < buffer.Length Then
                     buffer.Append(" AND ")
                 End If
@@ -766,11 +766,11 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                         '経営内容調べ 
 
                         '印刷対象
-                        If Me.KomonsakiGyoshu = ZaiFw2BasicInfoUtility.GyoshuType.Somoka Then
+                        If Me.KomonsakiGyoshu = ZaiFw2BasicInfoUtility.GyoshuType.Ippan Then
                             eigyoNaiyoShirabeResultData = New ZaiKbEigyoNaiyoShirabeOutputCreateLogicGW().CreateReportData(Me.UserContext, todo, tsukiTo)
-                        ElseIf Me.KomonsakiGyoshu = ZaiFw2BasicInfoUtility.GyoshuType.Igyou Then
+                        ElseIf Me.KomonsakiGyoshu = ZaiFw2BasicInfoUtility.GyoshuType.IGyo Then
                             eigyoNaiyoShirabeResultData = New ZaiKbIgyoEigyoNaiyoShirabeOutputCreateLogicGW().CreateReportData(Me.UserContext, todo, tsukiTo)
-                        ElseIf Me.KomonsakiGyoshu = ZaiFw2BasicInfoUtility.GyoshuType.Kensetsu Then
+                        ElseIf Me.KomonsakiGyoshu = ZaiFw2BasicInfoUtility.GyoshuType.KensetsuGyo Then
                             eigyoNaiyoShirabeResultData = New ZaiKbKensetsuEigyoNaiyoShirabeOutputCreateLogicGW().CreateReportData(Me.UserContext, todo, tsukiTo)
                         End If
 
@@ -792,10 +792,10 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                             End If
                         End If
 
-                        If Me.KomonsakiGyoshu = ZaiFw2BasicInfoUtility.GyoshuType.Somoka OrElse Me.KomonsakiGyoshu = ZaiFw2BasicInfoUtility.GyoshuType.Kensetsu Then
+                        If Me.KomonsakiGyoshu = ZaiFw2BasicInfoUtility.GyoshuType.Ippan OrElse Me.KomonsakiGyoshu = ZaiFw2BasicInfoUtility.GyoshuType.KensetsuGyo Then
                             'Ｔ．－ＴＫ全科共通
                             keieiNaiyoShirabeResultData = New ZaiKbKeieiNaiyoShirabeOutputCreateLogicGW().CreateReportData(Me.UserContext, todo, tsukiTo)
-                        ElseIf Me.KomonsakiGyoshu = ZaiFw2BasicInfoUtility.GyoshuType.Igyou Then
+                        ElseIf Me.KomonsakiGyoshu = ZaiFw2BasicInfoUtility.GyoshuType.IGyo Then
                             'Ｔ．－ＴＫ医科用
                             keieiNaiyoShirabeResultData = New ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogicGW().CreateReportData(Me.UserContext, todo, tsukiTo)
                         End If
@@ -1490,7 +1490,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
         ' Medical and construction clients always get the original budget table. For other
         ' clients, "0" selects the original, "1" the form version, and any other value an
         ' empty code.
-        If Me.KomonsakiGyoshu = ZaiFw2BasicInfoUtility.GyoshuType.Igyou OrElse Me.KomonsakiGyoshu = ZaiFw2BasicInfoUtility.GyoshuType.Kensetsu Then
+        If Me.KomonsakiGyoshu = ZaiFw2BasicInfoUtility.GyoshuType.IGyo OrElse Me.KomonsakiGyoshu = ZaiFw2BasicInfoUtility.GyoshuType.KensetsuGyo Then
 
             strKariGroupCode = "KaYosanKanri"
 
@@ -1552,7 +1552,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
         ' Renames only the form trial balances. For medical clients the name depends on
         ' Komonsaki.Kubun 0 or 1 together with paper code "4" or "6". For construction clients
         ' paper code "4" alone triggers it.
-        If Me.KomonsakiGyoshu = ZaiFw2BasicInfoUtility.GyoshuType.Igyou Then
+        If Me.KomonsakiGyoshu = ZaiFw2BasicInfoUtility.GyoshuType.IGyo Then
             If (0).Equals(Me.UserContext.Komonsaki.Kubun) Then
                 '医業用法人試算表で「4.試算表（フォーム）」時は、帳票名を変えてあげる。
                 If "4".Equals(OutputStyle.ShisanhyoPaperKbn) Then
@@ -1564,7 +1564,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                     Me.ChangeReportName(ReportEditClassKojinForm) = "医業用個人試算表(フォーム)"
                 End If
             End If
-        ElseIf Me.KomonsakiGyoshu = ZaiFw2BasicInfoUtility.GyoshuType.Kensetsu Then
+        ElseIf Me.KomonsakiGyoshu = ZaiFw2BasicInfoUtility.GyoshuType.KensetsuGyo Then
             If "4".Equals(OutputStyle.ShisanhyoPaperKbn) Then
                 Me.ChangeReportName(ReportEditClassHokokuForm) = "建設業用試算表(フォーム)"
             End If

@@ -285,6 +285,8 @@ Partial Public Class ZaiCFSagakuCheckData
         
         Private columnChoseiInputKbn As Global.System.Data.DataColumn
         
+        Private columnShikibetsuKamokuKbn As Global.System.Data.DataColumn
+        
         Private columnShikibetsuKamokuNaibuID As Global.System.Data.DataColumn
         
         Private columnKagenKbn As Global.System.Data.DataColumn
@@ -376,6 +378,14 @@ Partial Public Class ZaiCFSagakuCheckData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ShikibetsuKamokuKbnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShikibetsuKamokuKbn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property ShikibetsuKamokuNaibuIDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnShikibetsuKamokuNaibuID
@@ -435,9 +445,9 @@ Partial Public Class ZaiCFSagakuCheckData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiCFSagakuCheckRow(ByVal JimushoID As String, ByVal Renban As Integer, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date, ByVal ChoseiInputKbn As String, ByVal ShikibetsuKamokuNaibuID As Integer, ByVal KagenKbn As String, ByVal KishuKimatsuKbn As String) As M_ZaiCFSagakuCheckRow
+        Public Overloads Function AddM_ZaiCFSagakuCheckRow(ByVal JimushoID As String, ByVal Renban As Integer, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date, ByVal ChoseiInputKbn As String, ByVal ShikibetsuKamokuKbn As String, ByVal ShikibetsuKamokuNaibuID As Integer, ByVal KagenKbn As String, ByVal KishuKimatsuKbn As String) As M_ZaiCFSagakuCheckRow
             Dim rowM_ZaiCFSagakuCheckRow As M_ZaiCFSagakuCheckRow = CType(Me.NewRow,M_ZaiCFSagakuCheckRow)
-            Dim columnValuesArray() As Object = New Object() {JimushoID, Renban, RowVersion, LastUpdateUserID, LastUpdateTime, ChoseiInputKbn, ShikibetsuKamokuNaibuID, KagenKbn, KishuKimatsuKbn}
+            Dim columnValuesArray() As Object = New Object() {JimushoID, Renban, RowVersion, LastUpdateUserID, LastUpdateTime, ChoseiInputKbn, ShikibetsuKamokuKbn, ShikibetsuKamokuNaibuID, KagenKbn, KishuKimatsuKbn}
             rowM_ZaiCFSagakuCheckRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowM_ZaiCFSagakuCheckRow)
             Return rowM_ZaiCFSagakuCheckRow
@@ -466,6 +476,7 @@ Partial Public Class ZaiCFSagakuCheckData
             Me.columnLastUpdateUserID = MyBase.Columns("LastUpdateUserID")
             Me.columnLastUpdateTime = MyBase.Columns("LastUpdateTime")
             Me.columnChoseiInputKbn = MyBase.Columns("ChoseiInputKbn")
+            Me.columnShikibetsuKamokuKbn = MyBase.Columns("ShikibetsuKamokuKbn")
             Me.columnShikibetsuKamokuNaibuID = MyBase.Columns("ShikibetsuKamokuNaibuID")
             Me.columnKagenKbn = MyBase.Columns("KagenKbn")
             Me.columnKishuKimatsuKbn = MyBase.Columns("KishuKimatsuKbn")
@@ -486,6 +497,8 @@ Partial Public Class ZaiCFSagakuCheckData
             MyBase.Columns.Add(Me.columnLastUpdateTime)
             Me.columnChoseiInputKbn = New Global.System.Data.DataColumn("ChoseiInputKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnChoseiInputKbn)
+            Me.columnShikibetsuKamokuKbn = New Global.System.Data.DataColumn("ShikibetsuKamokuKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShikibetsuKamokuKbn)
             Me.columnShikibetsuKamokuNaibuID = New Global.System.Data.DataColumn("ShikibetsuKamokuNaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShikibetsuKamokuNaibuID)
             Me.columnKagenKbn = New Global.System.Data.DataColumn("KagenKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -778,6 +791,30 @@ Partial Public Class ZaiCFSagakuCheckData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NShikibetsuKamokuKbn() As Object
+            Get
+                Return Me(Me.tableM_ZaiCFSagakuCheck.ShikibetsuKamokuKbnColumn.ColumnName)
+            End Get
+            Set
+                Me(Me.tableM_ZaiCFSagakuCheck.ShikibetsuKamokuKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property ShikibetsuKamokuKbn() As String
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiCFSagakuCheck.ShikibetsuKamokuKbnColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiCFSagakuCheck' にある列 'ShikibetsuKamokuKbn' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableM_ZaiCFSagakuCheck.ShikibetsuKamokuKbnColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NShikibetsuKamokuNaibuID() As Object
             Get
                 Return Me(Me.tableM_ZaiCFSagakuCheck.ShikibetsuKamokuNaibuIDColumn.ColumnName)
@@ -918,6 +955,18 @@ Partial Public Class ZaiCFSagakuCheckData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetChoseiInputKbnNull()
             Me(Me.tableM_ZaiCFSagakuCheck.ChoseiInputKbnColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsShikibetsuKamokuKbnNull() As Boolean
+            Return Me.IsNull(Me.tableM_ZaiCFSagakuCheck.ShikibetsuKamokuKbnColumn.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetShikibetsuKamokuKbnNull()
+            Me(Me.tableM_ZaiCFSagakuCheck.ShikibetsuKamokuKbnColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

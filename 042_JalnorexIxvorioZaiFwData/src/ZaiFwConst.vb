@@ -1070,7 +1070,7 @@ Public Class ZaiFwConst
         ' widest tax-rate date (GetZeiritsuValidDate of imports, masters and search settings).
         Yoki = 0
         Yokii = 0
-        forthcomingTerm = 0
+        allTerm = 0
         KessanKi = 0
         Tsunokei = 0
         Honnen = 0
@@ -1095,7 +1095,7 @@ Public Class ZaiFwConst
         Zaimu = 0
         ' The current term (1): 当期 radios, month counts used as they stand, the current-term
         ' consumption tax and the tax class guides of the master screens.
-        allTerm = 1
+        forthcomingTerm = 1
         Tooki = 1
         Tou = 1
         ToTou = 1

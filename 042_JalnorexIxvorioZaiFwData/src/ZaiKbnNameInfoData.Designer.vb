@@ -725,7 +725,7 @@ Partial Public Class ZaiKbnNameInfoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiKbnNameInfoRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal KbnNameItemID As String, ByVal KbnNameItemName1 As String, ByVal KbnNameItemName2 As String, ByVal ChohyoKbn As Integer, ByVal ChohyoID As String, ByVal KamokuNaibuID As Integer, ByVal KamokuCode As Integer, ByVal KamokuCodeChar As String, ByVal HyojiName As String, ByVal ShiyoKbn As String, ByVal KbnNameItemName3 As String, ByVal DeleteKbn As Boolean, ByVal DeleteKbnName As String, ByVal ActionKbn As String, ByVal SakuseiKbn As String, ByVal KoshinKbn As String, ByVal KariHasseigaku As Decimal, ByVal KariKariUkeShohizei As Decimal, ByVal KariKariBaraiShohizei As Decimal, ByVal KashiHasseigaku As Decimal, ByVal KashiKariUkeShohizei As Decimal, ByVal KashiKariBaraiShohizei As Decimal, ByVal ZeiritsuKbn As String, ByVal ZeiritsuInputNo As String, ByVal KikanFrom As String, ByVal KikanTo As String, ByVal KbnNameID As String, ByVal KbnName As String, ByVal MidashiCFKamokuNaibuID As Integer, ByVal BunsekiKbn As String, ByVal DisplayOrder As Integer, ByVal Renban As Integer, ByVal TokureiName As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiKbnNameInfoRow
+        Public Overloads Function AddM_ZaiKbnNameInfoRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal KbnNameItemID As String, ByVal KbnNameItemName1 As String, ByVal KbnNameItemName2 As String, ByVal ChohyoKbn As Integer, ByVal ChohyoID As String, ByVal KamokuNaibuID As Integer, ByVal KamokuCode As Integer, ByVal KamokuCodeChar As String, ByVal HyojiName As String, ByVal ShiyoKbn As String, ByVal KbnNameItemName3 As String, ByVal DeleteKbn As Boolean, ByVal DeleteKbnName As String, ByVal ActionKbn As String, ByVal SakuseiKbn As String, ByVal KoshinKbn As String, ByVal KariHasseigaku As Decimal, ByVal KariKariUkeShohizei As Decimal, ByVal KariKariBaraiShohizei As Decimal, ByVal KashiHasseigaku As Decimal, ByVal KashiKariUkeShohizei As Decimal, ByVal KashiKariBaraiShohizei As Decimal, ByVal ZeiritsuKbn As String, ByVal ZeiritsuInputNo As String, ByVal KikanFrom As String, ByVal KikanTo As String, ByVal KbnNameID As Integer, ByVal KbnName As String, ByVal MidashiCFKamokuNaibuID As Integer, ByVal BunsekiKbn As String, ByVal DisplayOrder As Integer, ByVal Renban As Integer, ByVal TokureiName As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiKbnNameInfoRow
             Dim rowM_ZaiKbnNameInfoRow As M_ZaiKbnNameInfoRow = CType(Me.NewRow,M_ZaiKbnNameInfoRow)
             Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, ChohyoKbn, ChohyoID, KamokuNaibuID, KamokuCode, KamokuCodeChar, HyojiName, ShiyoKbn, KbnNameItemName3, DeleteKbn, DeleteKbnName, ActionKbn, SakuseiKbn, KoshinKbn, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, ZeiritsuKbn, ZeiritsuInputNo, KikanFrom, KikanTo, KbnNameID, KbnName, MidashiCFKamokuNaibuID, BunsekiKbn, DisplayOrder, Renban, TokureiName, RowVersion, LastUpdateUserID, LastUpdateTime}
             rowM_ZaiKbnNameInfoRow.ItemArray = columnValuesArray
@@ -735,7 +735,7 @@ Partial Public Class ZaiKbnNameInfoData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByJimushoIDKbnNameIDKbnNameItemID(ByVal JimushoID As String, ByVal KbnNameID As String, ByVal KbnNameItemID As String) As M_ZaiKbnNameInfoRow
+        Public Function FindByJimushoIDKbnNameIDKbnNameItemID(ByVal JimushoID As String, ByVal KbnNameID As Integer, ByVal KbnNameItemID As String) As M_ZaiKbnNameInfoRow
             Return CType(Me.Rows.Find(New Object() {JimushoID, KbnNameID, KbnNameItemID}),M_ZaiKbnNameInfoRow)
         End Function
         
@@ -855,7 +855,7 @@ Partial Public Class ZaiKbnNameInfoData
             MyBase.Columns.Add(Me.columnKikanFrom)
             Me.columnKikanTo = New Global.System.Data.DataColumn("KikanTo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKikanTo)
-            Me.columnKbnNameID = New Global.System.Data.DataColumn("KbnNameID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKbnNameID = New Global.System.Data.DataColumn("KbnNameID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKbnNameID)
             Me.columnKbnName = New Global.System.Data.DataColumn("KbnName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKbnName)
@@ -1694,9 +1694,9 @@ Partial Public Class ZaiKbnNameInfoData
             End Set
         End Property
         
-        Public Property KbnNameID() As String
+        Public Property KbnNameID() As Integer
             Get
-                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKbnNameInfo.KbnNameIDColumn.ColumnName))
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiKbnNameInfo.KbnNameIDColumn.ColumnName))
             End Get
             Set
                 Me(Me.tableM_ZaiKbnNameInfo.KbnNameIDColumn.ColumnName) = value

@@ -337,7 +337,7 @@ Public Partial Class frmZaiKbKeieiBunsekiOutput
                             keyQueue.Add(key)
                         Case "ZaiKbEigyoNaiyoShirabeOutputEditControl"
                             '営業内容調べ　（営利顧問先の場合、必須)
-                            If KomonsakiGyoshu = Jalnorex.Ixvorio.Zai.Fw2.UI.ZaiFw2BasicInfoUtility.GyoshuType.Eiri Then
+                            If KomonsakiGyoshu = Jalnorex.Ixvorio.Zai.Fw2.UI.ZaiFw2BasicInfoUtility.GyoshuType.Ippan Then
                                 eigyoNaiyoShirabeData = New Jalnorex.Ixvorio.Zai.Kb.UI.ServiceGateway.ZaiKbEigyoNaiyoShirabeOutputCreateLogicGW().CreateReportData(MyBase.UserContext, _
                                                                                                              fromTsukisu, _
                                                                                                              toTsukisu)
@@ -345,7 +345,7 @@ Public Partial Class frmZaiKbKeieiBunsekiOutput
                                 eigyoNaiyoShirabeData = New Jalnorex.Ixvorio.Zai.Kb.UI.ServiceGateway.ZaiKbIgyoEigyoNaiyoShirabeOutputCreateLogicGW().CreateReportData(MyBase.UserContext, _
                                                                                                              fromTsukisu, _
                                                                                                              toTsukisu)
-                            ElseIf KomonsakiGyoshu = Jalnorex.Ixvorio.Zai.Fw2.UI.ZaiFw2BasicInfoUtility.GyoshuType.Kensetsu Then
+                            ElseIf KomonsakiGyoshu = Jalnorex.Ixvorio.Zai.Fw2.UI.ZaiFw2BasicInfoUtility.GyoshuType.KensetsuGyo Then
                                 eigyoNaiyoShirabeData = New Jalnorex.Ixvorio.Zai.Kb.UI.ServiceGateway.ZaiKbKensetsuEigyoNaiyoShirabeOutputCreateLogicGW().CreateReportData(MyBase.UserContext, _
                                                                                                              fromTsukisu, _
                                                                                                              toTsukisu)
@@ -369,8 +369,8 @@ Public Partial Class frmZaiKbKeieiBunsekiOutput
                                 End If
                             End If
 
-                            If KomonsakiGyoshu = Jalnorex.Ixvorio.Zai.Fw2.UI.ZaiFw2BasicInfoUtility.GyoshuType.Eiri _
-                            OrElse KomonsakiGyoshu = Jalnorex.Ixvorio.Zai.Fw2.UI.ZaiFw2BasicInfoUtility.GyoshuType.Kensetsu Then
+                            If KomonsakiGyoshu = Jalnorex.Ixvorio.Zai.Fw2.UI.ZaiFw2BasicInfoUtility.GyoshuType.Ippan _
+                            OrElse KomonsakiGyoshu = Jalnorex.Ixvorio.Zai.Fw2.UI.ZaiFw2BasicInfoUtility.GyoshuType.KensetsuGyo Then
                                 keieiNaiyoShirabeData = New Jalnorex.Ixvorio.Zai.Kb.UI.ServiceGateway.ZaiKbKeieiNaiyoShirabeOutputCreateLogicGW().CreateReportData(MyBase.UserContext, _
                                                         fromTsukisu, _
                                                         toTsukisu)
@@ -780,7 +780,7 @@ Public Partial Class frmZaiKbKeieiBunsekiOutput
         If (OutputStyleRow.KbYoyaku5kiOutputKbn) Then groupCodes.Add(KbYoyakuGokiBSPL)
 
         ' 小業種区分が営利の場合は表示する。
-        If (KomonsakiGyoshu = Jalnorex.Ixvorio.Zai.Fw2.UI.ZaiFw2BasicInfoUtility.GyoshuType.Eiri AndAlso OutputStyleRow.KbRengetsuSonnekiOutputKbn) Then groupCodes.Add(KbRengetsuSonnekihyo)
+        If (KomonsakiGyoshu = Jalnorex.Ixvorio.Zai.Fw2.UI.ZaiFw2BasicInfoUtility.GyoshuType.Ippan AndAlso OutputStyleRow.KbRengetsuSonnekiOutputKbn) Then groupCodes.Add(KbRengetsuSonnekihyo)
 
         If (OutputStyleRow.KbBunkiGraphOutputKbn) Then groupCodes.Add(KbHikakuSonnekiBunkiten)
         If (OutputStyleRow.KbGyosekiGraphOutputKbn) Then groupCodes.Add(KbGyosekiSuii)

@@ -39,13 +39,13 @@ Partial Public Class frmZaiBmZandakaInput
                 If String.Empty.Equals(uclAtamadashiKamokuCode.Text) Then
                     If optInputStyle0.Checked Then
                         ' In input style 0 with an empty code, focus goes to the confirm
-                        ' button when no month is entered or the sheet is in page view.
+                        ' button when no month is entered or the sheet is read-only.
                         ' Otherwise the monthly sheet is scrolled to its first row and
                         ' activated.
                         If String.Empty.Equals(NStr(uclKeikaTsuki.DBValue)) Then
                             btnBaseAffirmation.Focus()
                         Else
-                            If shtBumonKamokuZandakaTsuki.ViewMode = CellViewMode.Page Then
+                            If shtBumonKamokuZandakaTsuki.ViewMode = ViewMode.ReadOnly Then
                                 btnBaseAffirmation.Focus()
                                 ' This early return must clear isExecuting itself. Otherwise
                                 ' every guarded handler on the screen would keep returning

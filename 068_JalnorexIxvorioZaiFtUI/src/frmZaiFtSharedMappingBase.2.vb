@@ -203,9 +203,23 @@ Partial Public Class frmZaiFtSharedMappingBase
     Public Property Payment As Zai.Fw.Data.ZaiFwConst.SharedImport.Payment
 
     Public Property MappingData As ZaiSharedImportMappingData
+        Get
+            Return m_MappingData
+        End Get
+        Set(ByVal value As ZaiSharedImportMappingData)
+            m_MappingData = value
+        End Set
+    End Property
 
     ''' <summary>前処理対応 対象伝票IDを持ったデータ情報（変更チェック用）</summary>
     Public Property MappingDataOrigin As ZaiSharedImportMappingData
+        Get
+            Return m_MappingDataOrigin
+        End Get
+        Set(ByVal value As ZaiSharedImportMappingData)
+            m_MappingDataOrigin = value
+        End Set
+    End Property
 
     Public Property KomonsakiData As CmmKomonsakiInfoData
     Public Property KomonsakiEarlyShohizeiData As CmmKomonsakiEarlyShohizeiInfoData

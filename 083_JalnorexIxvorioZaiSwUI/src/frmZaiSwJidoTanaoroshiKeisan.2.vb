@@ -403,7 +403,7 @@ Partial Public Class frmZaiSwJidoTanaoroshiKeisan
                         ' When on the last row, or when the closing entry is in state 2, focus
                         ' goes to the confirm button instead of a locked row.
                         If dgdShohinTanaoroshiKeisan.ActivePosition.MRow = dgdShohinTanaoroshiKeisan.MaxMRows - 1 _
-                                Or CType(dispData, ZaiSwJidoTanaoroshiKeisanDispData).GetsumatsuDispState = 2 Then
+                                Or CType(dispData, ZaiSwJidoTanaoroshiKeisanData).GetsumatsuDispState = 2 Then
                             '最終行の場合(末期の場合)は確認ボタンに飛ばす
                             btnBaseAffirmation.Focus()
                         Else
@@ -428,7 +428,7 @@ Partial Public Class frmZaiSwJidoTanaoroshiKeisan
                         ' When on the first row, or when the opening entry is in state 2, there is
                         ' no editable row above.
                         If pos.MRow = 0 _
-                                Or CType(dispData, ZaiSwJidoTanaoroshiKeisanDispData).GesshoDispState = 2 Then
+                                Or CType(dispData, ZaiSwJidoTanaoroshiKeisanData).GesshoDispState = 2 Then
                             '先頭行の場合は確認ボタンに飛ばす
                             btnBaseAffirmation.Focus()
                         Else

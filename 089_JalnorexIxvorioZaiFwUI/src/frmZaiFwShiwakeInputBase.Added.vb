@@ -53,6 +53,14 @@ Partial Public Class frmZaiFwShiwakeInputBase
 
             '基礎データ・ガイド
             GetCommonData()
+            '仕訳メニュー(基底のメニュー項目のイベントを受けます。データホルダーの区分とメニューバー制御を読むので、その後で作ります)
+            If mnuZaiShiwakeMenu Is Nothing Then
+                mnuZaiShiwakeMenu = New ZaiFwShiwakeMenu()
+                Me.Menu = mnuZaiShiwakeMenu
+                mnuZaiShiwakeMenu.InitMenuItem(Me.UserContext)
+            End If
+            '派生画面の初期データの読込(派生画面の Load がその完了を待ちます)
+            GetInitData()
             InitImplantGuide()
 
             m_IsLoaded = True

@@ -37,7 +37,7 @@ Namespace Jalnorex.Ixvorio.Framework.DataAccess
         Public Function SelectReport(ByVal groupCode As String) As DataTable
             Dim params As New ParameterCollection
             params.Add("@GroupCode", groupCode)
-            Return ExecSelect("SELECT GroupCode, ClassName1, FormName FROM M_FwkReportList WHERE GroupCode = @GroupCode", params, CType(Nothing, GetDataSet)).Tables(0)
+            Return ExecSelect("SELECT GroupCode, ClassName1, FormName, IsActiveReports FROM M_FwkReportList WHERE GroupCode = @GroupCode", params, CType(Nothing, GetDataSet)).Tables(0)
         End Function
 
         ''' <summary>オプションライセンスの状態（登録がなければ Nothing）</summary>

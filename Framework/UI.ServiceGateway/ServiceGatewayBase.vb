@@ -32,8 +32,14 @@ Namespace Jalnorex.Ixvorio.Framework.UI.ServiceGateway
         ''' <param name="args">残りの引数</param>
         ''' <returns>メソッドの戻り値</returns>
         Protected Function Invoke(ByVal userContext As UserContextData, ByVal methodName As String, ByVal ParamArray args() As Object) As Object
-            Return CallLogic(GetLogic(), userContext, methodName, args)
+            ' 画面と裏のスレッドが同じゲートウェイを使うことがあるので、一つのロジックへの呼び出しは順に行います
+            ' (ロジックは取得結果をインスタンスに持ちます)
+            SyncLock m_LogicLock
+                Return CallLogic(GetLogic(), userContext, methodName, args)
+            End SyncLock
         End Function
+
+        Private ReadOnly m_LogicLock As New Object()
 
         ''' <summary>
         ''' ビジネスロジックのメソッドを、同じ型のゲートウェイすべてで共有するインスタンスで呼び出す

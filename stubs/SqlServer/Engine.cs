@@ -367,7 +367,7 @@ namespace SqlServerStandIn
             var shape = Run(select, false);
             fmtOnly = saved;
             var cols = shape.Names.Select((n, i) => "\"" + n.Replace("\"", "\"\"") + "\" " + (shape.Decls[i] ?? "")
-                + (SqlRewrite.IsCharType(shape.Decls[i]) ? " COLLATE TSQL" : ""));
+                + (SqlRewrite.IsCharType(shape.Decls[i]) ? " COLLATE TSQL" : SqlRewrite.IsDateType(shape.Decls[i]) ? " COLLATE TSQL_DT" : ""));
             bool temp = target.T.StartsWith("#");
             Exec("CREATE " + (temp ? "TEMP " : "") + "TABLE " + target + " (" + string.Join(", ", cols) + ")");
             var r = Run("INSERT INTO " + target + " " + select, true);
@@ -508,7 +508,7 @@ namespace SqlServerStandIn
         {
             if (tranCount == 0)
             {
-                Exec("BEGIN IMMEDIATE");
+                Exec("BEGIN");
                 tranId = Interlocked.Increment(ref lastTransactionId);
                 w.EnvChange(8, Descriptor(tranId), new byte[0]);
             }

@@ -293,7 +293,7 @@ namespace SqlServerStandIn
         /// <summary>Rewrites one statement's tokens for SQLite and returns its text.</summary>
         public static string Translate(List<Tok> input, ISet<string> tableVariables = null)
         {
-            var t = Pass1(OrderByOutputNames(UnionParens(Unpivot(EqualsAliases(input)))), tableVariables);
+            var t = Pass1(OrderByOutputNames(UnionParens(Unpivot(DerivedColumnLists(EqualsAliases(input))))), tableVariables);
             return Join(Plus(t, 0, t.Count));
         }
 
@@ -335,6 +335,57 @@ namespace SqlServerStandIn
                 }
                 t.RemoveRange(start, end - start);
                 t.InsertRange(start, list);
+            }
+            return t;
+        }
+
+        /// <summary>
+        /// (SELECT a, b ...) [AS] name(c1, c2): a derived table with a column list, which SQLite lacks -> the list's names become the
+        /// aliases of the select list's items, by position: (SELECT a AS c1, b AS c2 ...) name.
+        /// </summary>
+        static List<Tok> DerivedColumnLists(List<Tok> input)
+        {
+            var t = new List<Tok>(input);
+            for (int j = 0; j + 3 < t.Count; j++)
+            {
+                if (t[j].K != K.RP) continue;
+                int n = j + 1;
+                if (t[n].Is("AS")) n++;
+                if (n + 2 >= t.Count || !t[n].IsName || Keywords.Contains(t[n].T) || t[n + 1].K != K.LP) continue;
+                int close = Match(t, n + 1);
+                var names = SplitCommas(t, n + 2, close);
+                if (names.Count == 0 || names.Any(x => x.Count != 1 || !x[0].IsName)) continue;
+                int open = -1, depth = 0;
+                for (int k = j; k >= 0; k--)
+                {
+                    if (t[k].K == K.RP) depth++;
+                    else if (t[k].K == K.LP && --depth == 0) { open = k; break; }
+                }
+                if (open < 0 || !t[open + 1].Is("SELECT")) continue;
+                int start = open + 2, end = start;
+                while (start < j && t[start].IsAny("DISTINCT", "ALL")) start++;
+                for (depth = 0, end = start; end < j; end++)
+                {
+                    if (t[end].K == K.LP) depth++;
+                    else if (t[end].K == K.RP) depth--;
+                    else if (depth == 0 && t[end].IsAny("FROM", "WHERE", "GROUP", "HAVING", "ORDER", "UNION", "EXCEPT", "INTERSECT")) break;
+                }
+                var items = SplitCommas(t, start, end);
+                if (items.Count != names.Count) continue;
+                var list = new List<Tok>();
+                for (int k = 0; k < items.Count; k++)
+                {
+                    var item = items[k];
+                    if (item.Count > 2 && item[item.Count - 2].Is("AS")) item = item.Take(item.Count - 2).ToList();
+                    if (list.Count > 0) list.Add(Comma);
+                    list.AddRange(item);
+                    list.Add(W("AS"));
+                    list.Add(names[k][0]);
+                }
+                t.RemoveRange(n + 1, close - n);
+                t.RemoveRange(start, end - start);
+                t.InsertRange(start, list);
+                j = start + list.Count;
             }
             return t;
         }
@@ -463,7 +514,7 @@ namespace SqlServerStandIn
                     // COLLATE Japanese_CS_AS etc.: case-sensitive names -> TSQL_CS, binary ones -> BINARY, others -> TSQL.
                     string u = next.U;
                     o.Add(x);
-                    o.Add(W(u.Contains("_BIN") ? "BINARY" : u.Contains("_CS") ? "TSQL_CS" : "TSQL"));
+                    o.Add(W(u == "TSQL_DT" ? "TSQL_DT" : u.Contains("_BIN") ? "BINARY" : u.Contains("_CS") ? "TSQL_CS" : "TSQL"));
                     i++;
                     continue;
                 }
@@ -631,6 +682,16 @@ namespace SqlServerStandIn
             return CharTypes.Contains((p < 0 ? decl : decl.Substring(0, p)).Trim());
         }
 
+        static readonly HashSet<string> DateTypes = new HashSet<string>(StringComparer.OrdinalIgnoreCase) { "datetime", "datetime2", "smalldatetime", "date" };
+
+        /// <summary>datetime and the other date types: their columns take the collation TSQL_DT (dates compare as dates).</summary>
+        public static bool IsDateType(string decl)
+        {
+            if (decl == null) return false;
+            int p = decl.IndexOf('(');
+            return DateTypes.Contains((p < 0 ? decl : decl.Substring(0, p)).Trim());
+        }
+
         /// <summary>CREATE TABLE name (defs) (also DECLARE @t TABLE (defs)): SQLite table; a rowversion column gets a new
         /// value from its default on insert and from a trigger on update.</summary>
         public static List<string> CreateTable(Tok name, List<Tok> t, int lp)
@@ -699,6 +760,7 @@ namespace SqlServerStandIn
                     col.Add(x);
                 }
                 if (IsCharType(type)) col.AddRange(Tokenize("COLLATE TSQL"));
+                else if (IsDateType(type)) col.AddRange(Tokenize("COLLATE TSQL_DT"));
                 if (d[0].T == rowversion) col.AddRange(Tokenize("DEFAULT (tsql_rowversion())"));
                 cols.Add(Translate(col));
                 if (keyAfter != null) cols.Add(Translate(StripIndexOptions(keyAfter)));

@@ -153,7 +153,7 @@ namespace SqlServerStandIn
         public static readonly CultureInfo Inv = CultureInfo.InvariantCulture;
         public static readonly Encoding Ansi = Encoding.GetEncoding(932);
         static readonly Regex DateTimeLike = new Regex(@"^\d{4}-\d{2}-\d{2} \d{2}:\d{2}:\d{2}(\.\d{1,7})?$", RegexOptions.Compiled);
-        static readonly string[] DateFormats =
+        internal static readonly string[] DateFormats =
         {
             "yyyy-MM-dd HH:mm:ss.FFFFFFF", "yyyy-MM-dd HH:mm:ss", "yyyy-MM-dd HH:mm", "yyyy-MM-dd", "yyyy-MM-ddTHH:mm:ss.FFFFFFF",
             "yyyy/MM/dd HH:mm:ss.FFFFFFF", "yyyy/MM/dd HH:mm:ss", "yyyy/MM/dd HH:mm", "yyyy/MM/dd", "yyyy/M/d", "yyyy-M-d",
@@ -373,6 +373,7 @@ namespace SqlServerStandIn
         {
             c.CreateCollation("TSQL", (a, b) => Japanese.Compare(a.TrimEnd(' '), b.TrimEnd(' '), Blind));
             c.CreateCollation("TSQL_CS", (a, b) => Japanese.Compare(a.TrimEnd(' '), b.TrimEnd(' '), Blind & ~CompareOptions.IgnoreCase));
+            c.CreateCollation("TSQL_DT", CompareDates);
             c.CreateFunction("tsql_rowversion", () =>
             {
                 long v, seen;
@@ -426,6 +427,19 @@ namespace SqlServerStandIn
             }
             if (a is long la && b is long lb) { try { return checked(la + lb); } catch (OverflowException) { return (double)la + lb; } }
             return Values.ToDouble(a) + Values.ToDouble(b);
+        }
+
+        /// <summary>
+        /// The collation of datetime columns: as SQL Server converts a string compared with a datetime to a datetime, two
+        /// values that both read as dates ('2026/05/01', '2026-05-01 00:00:00.000') compare as dates; others as text.
+        /// </summary>
+        static int CompareDates(string a, string b)
+        {
+            if (a.Length == b.Length && a.Length >= 10 && a[4] == '-' && b[4] == '-') return string.CompareOrdinal(a, b);
+            if (DateTime.TryParseExact(a.Trim(), Values.DateFormats, Values.Inv, DateTimeStyles.AllowWhiteSpaces, out var da)
+                && DateTime.TryParseExact(b.Trim(), Values.DateFormats, Values.Inv, DateTimeStyles.AllowWhiteSpaces, out var db))
+                return DateTime.Compare(da, db);
+            return string.CompareOrdinal(a, b);
         }
 
         static string Left(string s, int n) => n <= 0 ? "" : n >= s.Length ? s : s.Substring(0, n);

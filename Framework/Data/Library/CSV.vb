@@ -85,7 +85,7 @@ Namespace Framework.Library.CSV
         ''' CSV ファイルを読む。
         ''' </summary>
         ''' <param name="fileName">ファイル名</param>
-        ''' <param name="includeFirstLine">True なら 1 行目（見出し）もデータの行に入れる。False なら 1 行目を読み飛ばす</param>
+        ''' <param name="includeFirstLine">1 行目（見出し）はどちらでもデータの行 0 に入る（呼び出し元はどれも Rows(0) を見出しとして読む）</param>
         ''' <param name="format">書式</param>
         ''' <param name="skipEmptyLine">True なら空行を読み飛ばす</param>
         Public Function LoadCsvEx(ByVal fileName As String, ByVal includeFirstLine As Boolean, ByVal format As CsvFormat, ByVal skipEmptyLine As Boolean) As CsvLoadResultData
@@ -95,12 +95,8 @@ Namespace Framework.Library.CSV
             Try
                 Dim text As String = File.ReadAllText(fileName, format.Encoding)
                 Dim records As List(Of List(Of String)) = Parse(text, format)
-                Dim first As Boolean = True
                 For Each record As List(Of String) In records
-                    Dim isFirst As Boolean = first
-                    first = False
                     If skipEmptyLine AndAlso record.Count = 1 AndAlso record(0) = String.Empty Then Continue For
-                    If isFirst AndAlso Not includeFirstLine Then Continue For
                     While table.Columns.Count < record.Count
                         table.Columns.Add("Column" & (table.Columns.Count + 1).ToString(), GetType(String)).DefaultValue = String.Empty
                     End While

@@ -394,7 +394,9 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
                 If String.IsNullOrEmpty(Convert.ToString(src("ClassName1"))) Then
                     Continue For
                 End If
-                table.Rows.Add(Convert.ToString(src("FormName")), Convert.ToString(src("ClassName1")), Convert.ToString(src("GroupCode")), Convert.ToString(src("FormName")), 0, 0, 0, 0, 1, 0, table.Rows.Count + 1)
+                ' 帳票の出力方式(登録の IsActiveReports、未設定は False)
+                Dim isActiveReports As Boolean = src.Table.Columns.Contains("IsActiveReports") AndAlso Not IsDBNull(src("IsActiveReports")) AndAlso Convert.ToBoolean(src("IsActiveReports"))
+                table.Rows.Add(Convert.ToString(src("FormName")), Convert.ToString(src("ClassName1")), Convert.ToString(src("GroupCode")), Convert.ToString(src("FormName")), 0, 0, 0, 0, 1, 0, table.Rows.Count + 1, isActiveReports)
             Next
             SetReportList(table)
         End Sub
@@ -433,6 +435,7 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
             For Each name As String In New String() {"Teishutsu", "Hikae", "JimushoHikae", "Jumen", "Etc1", "Etc2", "SortNo"}
                 table.Columns.Add(name, GetType(Integer))
             Next
+            table.Columns.Add("IsActiveReports", GetType(Boolean)).DefaultValue = False
             Return table
         End Function
 

@@ -119,11 +119,11 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             End Set
         End Property
 
-        ''' <summary>データベースの値(Nothing/DBNull は空文字)</summary>
+        ''' <summary>データベースの値(空の欄は DBNull。設定の Nothing/DBNull は空文字)</summary>
         <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
         Public Property DBValue As Object
             Get
-                Return Me.Text
+                Return If(Me.Text = "", CObj(DBNull.Value), Me.Text)
             End Get
             Set(value As Object)
                 Me.Text = If(value Is Nothing OrElse IsDBNull(value), "", value.ToString())

@@ -75,14 +75,14 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Return c.Value
         End Function
 
-        ''' <summary>全セルの値・エラーを初期化します</summary>
+        ''' <summary>全セルのエラー表示を初期化します(値は残します)</summary>
         Public Sub InitCell()
-            ClearData()
+            ClearErrors()
         End Sub
 
-        ''' <summary>シートを初期状態(値・エラーなし、先頭表示)にします</summary>
+        ''' <summary>シートを初期状態(エラーなし、先頭表示)にします。値は残します(データの設定・連結の後にも呼ばれます)</summary>
         Public Sub InitSheet()
-            ClearData()
+            ClearErrors()
             If m_Sheet IsNot Nothing Then m_Sheet.TopLeft = New Position(0, 0)
             If m_MSheet IsNot Nothing AndAlso m_MSheet.MaxMRows > 0 Then m_MSheet.TopLeft = New MPosition(0, 0, 0)
         End Sub
@@ -158,6 +158,16 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Dim c As Cell = CellAt(position)
             If c IsNot Nothing Then c.BackColor = m_ErrorColors(k)
             If TypeOf c Is MCell Then DirectCast(c, MCell).ErrorText = Nothing
+        End Sub
+
+        ''' <summary>エラー表示のセルをすべて元に戻します</summary>
+        Private Sub ClearErrors()
+            For Each k As String In m_Errors.ToArray()
+                Dim p As String() = k.Split(","c)
+                If p.Length <> 3 Then Continue For
+                ClearCellError(If(m_MSheet IsNot Nothing, CObj(New MPosition(CInt(p(0)), CInt(p(1)), CInt(p(2)))), New Position(CInt(p(1)), CInt(p(2)))))
+            Next
+            m_Errors.Clear()
         End Sub
 
         Public Function IsCellError(ByVal position As Object) As Boolean
@@ -643,7 +653,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         End Sub
 
         ''' <summary>
-        ''' 一件(MRow)のセルの値を、一覧のデータ元(DataSource/DataMember)の同じ行の同じ名前の列へ書き戻します
+        ''' 一件(MRow)のセルの値を、一覧のデータ元(DataSource/DataMember)の同じ行の列(セルの DataField、なければセルの名前の列)へ書き戻します
         ''' (値のないセルは DBNull)。データ元のない一覧、範囲外の行では何もしません。
         ''' </summary>
         Public Sub UpdateMRowToDataSet(ByVal mRow As Integer)
@@ -659,8 +669,10 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             End If
             If view Is Nothing OrElse mRow < 0 OrElse mRow >= view.Count Then Return
             For Each col As DataColumn In view.Table.Columns
-                If col.ReadOnly OrElse Not Template.Cells.HasKey(col.ColumnName) Then Continue For
-                Dim v As Object = Me(mRow, col.ColumnName).Value
+                ' the cell whose DataField names the column, else the cell of that name
+                Dim p As Point = Template.Cells.GetDataFieldIndex(col.ColumnName)
+                If col.ReadOnly OrElse (p.X < 0 AndAlso Not Template.Cells.HasKey(col.ColumnName)) Then Continue For
+                Dim v As Object = If(p.X >= 0, Me(mRow, p.X, p.Y), Me(mRow, col.ColumnName)).Value
                 view(mRow)(col.ColumnName) = If(v Is Nothing OrElse (TypeOf v Is String AndAlso CStr(v) = "" AndAlso col.DataType IsNot GetType(String)), DBNull.Value, v)
             Next
         End Sub

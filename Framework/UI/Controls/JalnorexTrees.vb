@@ -72,9 +72,9 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Protected Overridable Sub PageAfterSelect()
         End Sub
 
-        ''' <summary>ページを離れる前に呼ばれます。False で離れません</summary>
+        ''' <summary>ページを離れる前に呼ばれます。True で離れません(入力誤りなど)</summary>
         Protected Overridable Function PageBeforeSelect() As Boolean
-            Return True
+            Return False
         End Function
 
         ''' <summary>ページの内容を保存します。False で保存失敗</summary>
@@ -384,7 +384,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         End Function
 
         Private Sub treBase_BeforeSelect(sender As Object, e As BeforeSelectEventArgs) Handles treBase.BeforeSelect
-            If m_CurrentPage IsNot Nothing AndAlso Not m_CurrentPage.DoBeforeSelect() Then e.Cancel = True
+            If m_CurrentPage IsNot Nothing AndAlso m_CurrentPage.DoBeforeSelect() Then e.Cancel = True
         End Sub
 
         Private Sub treBase_AfterSelect(sender As Object, e As Infragistics.Win.UltraWinTree.SelectEventArgs) Handles treBase.AfterSelect

@@ -383,7 +383,8 @@ Namespace GrapeCity.Win.ElTabelle
         End Sub
 
         Private Sub View_CurrentCellChanged(sender As Object, e As EventArgs) Handles View.CurrentCellChanged
-            If m_Moving Then Return
+            ' the view sets its first cell itself while the grid is laid out (rows/template): not a move into a cell
+            If m_Moving OrElse m_Laying Then Return
             Dim cur As DataGridViewCell = View.CurrentCell
             If cur Is Nothing Then Return
             If cur.RowIndex = m_LastRow AndAlso cur.ColumnIndex = m_LastColumn Then Return
@@ -1186,6 +1187,14 @@ Namespace GrapeCity.Win.ElTabelle
             End Get
         End Property
 
+        ''' <summary>Column (X) and row (Y) of the template cell bound to a data column by its DataField (-1, -1 if none)</summary>
+        Public Function GetDataFieldIndex(ByVal dataField As String) As Point
+            For Each c As Cell In m_Cells.Values
+                If Not String.IsNullOrEmpty(c.DataField) AndAlso String.Equals(c.DataField, dataField, StringComparison.OrdinalIgnoreCase) Then Return New Point(c.GridColumn, c.GridRow)
+            Next
+            Return New Point(-1, -1)
+        End Function
+
         Friend Function FindTemplateCell(ByVal row As Integer, ByVal column As Integer) As Cell
             Dim c As Cell = Nothing
             m_Cells.TryGetValue((CLng(row) << 20) Or column, c)
@@ -1231,6 +1240,7 @@ Namespace GrapeCity.Win.ElTabelle
                 c.Caption = TryCast(kv.Value, TCell)?.Caption
                 c.Editor = If(ed Is Nothing, kv.Value.Editor, ed.Clone())
                 c.BackColor = kv.Value.BackColor : c.ForeColor = kv.Value.ForeColor : c.Lock = kv.Value.Lock
+                c.DataField = kv.Value.DataField : c.Enabled = kv.Value.Enabled
                 target.m_Cells(kv.Key) = c
             Next
             target.m_MaxColumns = m_MaxColumns : target.MaxRows = MaxRows : target.RowHeight = RowHeight
@@ -1569,7 +1579,13 @@ Namespace GrapeCity.Win.ElTabelle
 
         Default Public ReadOnly Property Item(ByVal mRow As Integer, ByVal column As Integer, ByVal row As Integer) As MCell
             Get
-                Return DirectCast(GetCell(ViewRow(mRow, row), column), MCell)
+                Dim c As MCell = DirectCast(GetCell(ViewRow(mRow, row), column), MCell)
+                ' a record's cell is bound to the data column of its template cell
+                If String.IsNullOrEmpty(c.DataField) Then
+                    Dim t As Cell = m_Template.Cells.FindTemplateCell(row, column)
+                    If t IsNot Nothing Then c.DataField = t.DataField
+                End If
+                Return c
             End Get
         End Property
 
@@ -1773,7 +1789,10 @@ Namespace GrapeCity.Win.ElTabelle
             For i As Integer = 0 To view.Count - 1
                 For Each col As System.Data.DataColumn In view.Table.Columns
                     Dim v As Object = view(i)(col.ColumnName)
-                    Item(i, col.ColumnName).Value = If(IsDBNull(v), Nothing, v)
+                    ' the cell whose DataField names the column, else the cell of that name
+                    Dim p As Point = m_Template.Cells.GetDataFieldIndex(col.ColumnName)
+                    Dim cell As MCell = If(p.X >= 0, Item(i, p.X, p.Y), Item(i, col.ColumnName))
+                    cell.Value = If(IsDBNull(v), Nothing, v)
                 Next
             Next
             ApplyLayout()

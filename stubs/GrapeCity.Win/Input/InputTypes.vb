@@ -632,7 +632,14 @@ Namespace GrapeCity.Win.Input
                 Return If(item Is Nothing, CObj(Me.Text), item.Value)
             End Get
             Set(value As Object)
-                Me.Text = If(value Is Nothing, "", value.ToString())
+                ' 値または表示文字が同じ項目があればそれを選びます(デザイナーは項目の表示文字を設定します)
+                Dim item As Object = Me.Items.Cast(Of Object)().FirstOrDefault(Function(x) TypeOf x Is ListItemBase AndAlso
+                    (Object.Equals(DirectCast(x, ListItemBase).Value, value) OrElse (value IsNot Nothing AndAlso x.ToString() = value.ToString())))
+                If item IsNot Nothing Then
+                    MyBase.SelectedItem = item
+                Else
+                    Me.Text = If(value Is Nothing, "", value.ToString())
+                End If
             End Set
         End Property
         ''' <summary>選択項目(項目の型で返します。項目でない選択は Nothing)</summary>
@@ -642,7 +649,13 @@ Namespace GrapeCity.Win.Input
                 Return TryCast(MyBase.SelectedItem, ListItem)
             End Get
             Set(value As ListItem)
-                MyBase.SelectedItem = value
+                ' 項目の一覧にない項目(デザイナーが作る同じ内容の項目)は、値と表示文字が同じ一覧の項目を選びます
+                If value IsNot Nothing AndAlso Not Me.Items.Contains(value) Then
+                    MyBase.SelectedItem = Me.Items.Cast(Of Object)().FirstOrDefault(Function(x) TypeOf x Is ListItemBase AndAlso
+                        Object.Equals(DirectCast(x, ListItemBase).Value, value.Value) AndAlso x.ToString() = value.ToString())
+                Else
+                    MyBase.SelectedItem = value
+                End If
             End Set
         End Property
     End Class

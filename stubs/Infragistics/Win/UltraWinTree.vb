@@ -158,6 +158,7 @@ Namespace Infragistics.Win.UltraWinTree
                 Return Me.IsSelected
             End Get
             Set(value As Boolean)
+                If value AndAlso TypeOf Me.TreeView Is UltraTree Then DirectCast(Me.TreeView, UltraTree).m_Active = Me
                 If value AndAlso Me.TreeView IsNot Nothing Then Me.TreeView.SelectedNode = Me
             End Set
         End Property
@@ -308,11 +309,25 @@ Namespace Infragistics.Win.UltraWinTree
             End Get
         End Property
 
+        ''' <summary>the node last made active or selected (Mono's TreeView forgets its SelectedNode when its handle is made)</summary>
+        Friend m_Active As UltraTreeNode
+
+        ''' <summary>the node selected last while it is still in this tree (Nothing if none)</summary>
+        Private Function KeptNode() As UltraTreeNode
+            Dim n As UltraTreeNode = TryCast(Me.SelectedNode, UltraTreeNode)
+            If n Is Nothing AndAlso m_Active IsNot Nothing AndAlso m_Active.TreeView Is Me Then n = m_Active
+            Return n
+        End Function
+
+        ''' <summary>the active node; a tree with nodes and none active has its first node active (callers use it right after rebuilding the nodes)</summary>
         Public Property ActiveNode As UltraTreeNode
             Get
-                Return TryCast(Me.SelectedNode, UltraTreeNode)
+                Dim n As UltraTreeNode = KeptNode()
+                If n Is Nothing AndAlso MyBase.Nodes.Count > 0 Then n = TryCast(MyBase.Nodes(0), UltraTreeNode)
+                Return n
             End Get
             Set(value As UltraTreeNode)
+                m_Active = value
                 Me.SelectedNode = value
             End Set
         End Property
@@ -320,7 +335,8 @@ Namespace Infragistics.Win.UltraWinTree
         Public ReadOnly Property SelectedNodes As List(Of UltraTreeNode)
             Get
                 Dim l As New List(Of UltraTreeNode)()
-                If TypeOf Me.SelectedNode Is UltraTreeNode Then l.Add(DirectCast(Me.SelectedNode, UltraTreeNode))
+                Dim n As UltraTreeNode = KeptNode()
+                If n IsNot Nothing Then l.Add(n)
                 Return l
             End Get
         End Property
@@ -387,6 +403,7 @@ Namespace Infragistics.Win.UltraWinTree
         End Sub
 
         Protected Overrides Sub OnAfterSelect(e As TreeViewEventArgs)
+            m_Active = TryCast(e.Node, UltraTreeNode)
             MyBase.OnAfterSelect(e)
             RaiseEvent AfterSelect(Me, New SelectEventArgs(Me.SelectedNodes))
         End Sub

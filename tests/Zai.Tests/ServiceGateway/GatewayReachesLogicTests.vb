@@ -24,10 +24,9 @@ Public Class GatewayReachesLogicTests
     ''' </summary>
     Private Shared ReadOnly KnownGaps As String() = {
         "Zai.Fw.UI.ServiceGateway ZaiFwGenponKazeiKbnLogicGW.GetGenponKazeiKbnInfo: no GetGenponKazeiKbnInfo in ZaiFwGenponKazeiKbnLogic (its GetKazeiKbnInfo also takes isInvalidKazeiKbnUse and returns ZaiFwKazeiKbnData); the gateway method has no caller",
-        "Zai.Fw2.UI.ServiceGateway ZaiFw2BumonLogicGW.CopyBumonTable: ZaiFw2BumonLogic is in no source file of the part; the class written for it has no CopyBumonTable yet",
         "Zai.Fw2.UI.ServiceGateway ZaiFw2BumonLogicGW.SetParentBumon: ZaiFw2BumonLogic is in no source file of the part; the class written for it has no SetParentBumon yet",
-        "Zai.Fw2.UI.ServiceGateway ZaiFw2CreateKomonsakiLogicGW.CreateKamoku: logic class ZaiFw2CreateKomonsakiLogic left out of the build (ZaiFw2CreateKomonsakiLogic.vb)",
-        "Zai.Fw2.UI.ServiceGateway ZaiFw2CreateKomonsakiLogicGW.CreateKomonsaki: logic class ZaiFw2CreateKomonsakiLogic left out of the build (ZaiFw2CreateKomonsakiLogic.vb)",
+        "Zai.Fw2.UI.ServiceGateway ZaiFw2CreateKomonsakiLogicGW.CreateKamoku: logic class ZaiFw2CreateKomonsakiLogic left out of the build (ZaiFw2CreateKomonsakiLogic.vb): its DAC ZaiFw2CreateKomonsakiDac stands in no part, the seed has no template rows, and 7 of its 31 methods write values no code shows; no screen calls this gateway",
+        "Zai.Fw2.UI.ServiceGateway ZaiFw2CreateKomonsakiLogicGW.CreateKomonsaki: logic class ZaiFw2CreateKomonsakiLogic left out of the build (ZaiFw2CreateKomonsakiLogic.vb): its DAC ZaiFw2CreateKomonsakiDac stands in no part, the seed has no template rows, and 7 of its 31 methods write values no code shows; no screen calls this gateway",
         "Zai.Kb.UI.ServiceGateway ZaiKbKensetsuEigyoNaiyoShirabeOutputCreateLogicGW.CreateReportData: ZaiKbKensetsuEigyoNaiyoShirabeOutputCreateLogic.CreateReportData is in ZaiKbKensetsuEigyoNaiyoShirabeOutputCreateLogic.3.vb, left out of the build",
         "Zai.Kc.UI.ServiceGateway ZaiKcShohizeiErrorCheckKikanSetteiLogicGW.CheckShohizeiError: no CheckShohizeiError in ZaiKcShohizeiErrorCheckKikanSetteiLogic (the check is Zai.Sh ZaiShShohizeiCalcLogic.CheckShohizeiError, which the screens call through ZaiShShohizeiCalcLogicGW); the gateway method has no caller",
         "Zai.Ks.UI.ServiceGateway ZaiKsChukiInputBusinessLogicGW.GetZaiKessanshoChukiDaiGenponData: logic class ZaiKsChukiInputBusinessLogic left out of the build (ZaiKsChuki150.vb)",

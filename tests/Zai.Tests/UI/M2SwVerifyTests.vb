@@ -63,7 +63,9 @@ Namespace UI
 
             Dim shown As Decimal() = Nothing
             Dim count As String = Nothing
-            Dim failure As String = ui.Run(Function()
+            Dim failure As String
+            Try
+            failure = ui.Run(Function()
                                                Dim menu As frmZaiFwMenu = Program.CreateMenu()
                                                Dim f As New frmZaiSwVerify()
                                                Try
@@ -83,6 +85,9 @@ Namespace UI
                                                    menu.Dispose()
                                                End Try
                                            End Function, TimeSpan.FromSeconds(90))
+            Finally
+                Call New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiShiwakeDenpyoDac().DeleteInfo("0001", 1, 9831)
+            End Try
             Assert.True(failure Is Nothing, failure)
             Assert.Contains(5432D, shown)
             Assert.Equal(shown.Length.ToString(), count)

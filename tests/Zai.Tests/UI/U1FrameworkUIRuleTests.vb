@@ -9,6 +9,8 @@ Imports Jalnorex.Ixvorio.Framework.UI
 ''' cells into its data before the screen reads them (019's tax-rate replacement reads the table right after it),
 ''' and a screen opened through FormController already has its opener's user context while it is being built
 ''' (Designer settings fire handlers that read it: 083's verify and check-list screens).
+''' Session 5: a page that answers True to PageBeforeSelect (an input error) is not left, one that answers False is;
+''' cells bound by DataField show and write back their column; InitSheet keeps the values it is called after.
 ''' Each case runs on the UI thread of a MenuThread.
 ''' </summary>
 Public Class U1FrameworkUIRuleTests
@@ -66,6 +68,58 @@ Public Class U1FrameworkUIRuleTests
                        stored = table.Rows(0)("AfterKingaku")
                    End Sub)
         Assert.Equal(250D, stored)
+    End Sub
+
+    ''' <summary>
+    ''' A multi-row list whose template binds its cells by DataField only (062's project list builds it so) shows each record's
+    ''' values in those cells and writes the edited cell back to its column.
+    ''' </summary>
+    <Fact>
+    Public Sub DataFieldBoundCellsShowAndWriteBackTheirColumn()
+        Dim shown As Object = Nothing
+        Dim stored As Object = Nothing
+        OnUiThread(Sub()
+                       Dim table As New DataTable()
+                       table.Columns.Add("BumonCode", GetType(String))
+                       table.Columns.Add("BumonName", GetType(String))
+                       table.Rows.Add("101", "営業部")
+                       Using sheet As New JalnorexMultiRowSheetEx()
+                           Dim template As New GrapeCity.Win.ElTabelle.Template()
+                           template.Cells(0, 0).DataField = "BumonCode"
+                           template.Cells(1, 0).DataField = "BumonName"
+                           sheet.Template = template
+                           sheet.DataSource = table
+                           shown = sheet(0, 1, 0).Value
+                           sheet(0, 1, 0).Value = "総務部"
+                           sheet.UpdateData()
+                       End Using
+                       stored = table.Rows(0)("BumonName")
+                   End Sub)
+        Assert.Equal("営業部", shown)
+        Assert.Equal("総務部", stored)
+    End Sub
+
+    ''' <summary>
+    ''' The sheet's InitSheet, which screens call after filling the sheet or binding its data (060's headcount list, 019's
+    ''' client list), keeps the values: only the error marks go.
+    ''' </summary>
+    <Fact>
+    Public Sub InitSheetKeepsTheValuesAndDropsTheErrorMarks()
+        Dim kept As Object = Nothing
+        Dim markedAfter As Boolean = True
+        OnUiThread(Sub()
+                       Using sheet As New JalnorexSheetEx()
+                           sheet.MaxColumns = 2
+                           sheet.MaxRows = 1
+                           sheet(0, 0).Value = "M4N"
+                           sheet.Controller.SetCellError(New GrapeCity.Win.ElTabelle.Position(1, 0))
+                           sheet.Controller.InitSheet()
+                           kept = sheet(0, 0).Value
+                           markedAfter = sheet.Controller.IsCellError(New GrapeCity.Win.ElTabelle.Position(1, 0))
+                       End Using
+                   End Sub)
+        Assert.Equal("M4N", kept)
+        Assert.False(markedAfter)
     End Sub
 
     <Fact>
@@ -129,7 +183,7 @@ Public Class U1TreeTestPage
     End Sub
 
     Protected Overrides Function PageBeforeSelect() As Boolean
-        Return Not m_HasError
+        Return m_HasError
     End Function
 End Class
 

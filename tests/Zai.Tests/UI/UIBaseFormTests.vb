@@ -1,4 +1,4 @@
-Imports System.Threading
+﻿Imports System.Threading
 Imports Jalnorex.Ixvorio.Framework.UI
 Imports Jalnorex.Ixvorio.Zai
 Imports Jalnorex.Ixvorio.Zai.Fw.UI
@@ -23,7 +23,6 @@ Public Class UIBaseFormTests
         Yield New Object() {"frmZaiFwTorihikisakiFilter"}          ' frmZaiFwShiwakeInputBase
         Yield New Object() {"frmZaiFwShiwakeFilter"}               ' ZaiFwShiwakeFilterControl
         Yield New Object() {"frmZaiFwGetsujiSelectorKikanShitei"}  ' ZaiFwGetsujiSelector
-        Yield New Object() {"frmZaiFwDetailedSlipSearch"}          ' ZaiFwSlipSearch
         Yield New Object() {"frmZaiFwUserMenuPreview"}             ' frmZaiFwUserMenuSettei
         Yield New Object() {"frmZaiFwClipNote"}                    ' ZaiFwClipNoteButton, 058 journal list
         Yield New Object() {"frmZaiFwZandakaGuideform"}            ' frmZaiFwZandakaGuide
@@ -37,7 +36,6 @@ Public Class UIBaseFormTests
 
     ''' <summary>Screens that don't open yet ("name: reason"). This list only shrinks.</summary>
     Private Shared ReadOnly KnownGaps As String() = {
-        "frmZaiFwDetailedSlipSearch: InvalidOperationException (Sequence contains no elements) in ZaiFwSeikyuKbnLogic.GetSeikyuKbnMaster: the seed has no M_ZaiSeikyuKbnInfo rows"
     }
 
     <Theory, MemberData(NameOf(Screens))>

@@ -1,0 +1,15 @@
+' Written for this build: what the designer's sheet data of shtYosan (the .resx entry "shtYosan.Data",
+' which the ElTabelle stand-in can't read) gave the budget sheet, as far as the screen's code names it:
+' the fifteen columns of YosanColumn (code, name, year, months 1-12) and no rows at first. The sheet
+' takes its rows from the accounts once they are read (SetYosanSheet), and the save that the term
+' combo's first change runs during Load (DataSave) walks the sheet's rows before any account is read.
+Partial Public Class frmZaiMsNenkanYosanInput
+
+    ''' <summary>予算シートを15列・行のない状態で始めます</summary>
+    Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+        Me.shtYosan.MaxColumns = YosanColumn.YosanGaku12 + 1
+        Me.shtYosan.MaxRows = 0
+        MyBase.OnLoad(e)
+    End Sub
+
+End Class

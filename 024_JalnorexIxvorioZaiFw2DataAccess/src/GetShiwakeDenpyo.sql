@@ -1,0 +1,96 @@
+-- GetShiwakeDenpyo.sql: written for this project from its callers (024 ZaiFw2ShiwakeDenpyoDac.SelectInfoFw2ZaiTannitsuInfo,
+-- reached through 084 ZaiSwSuitochoInputLogic and 031 ZaiFw2ShiwakeListInputControlLogic by the journal, cash-book and
+-- ledger entry screens of 083) into the columns of C_ZaiTannitsuInfo (042 CZaiTannitsuInfoData). It ends inside its WHERE
+-- clause: the DAC appends the serial-number and row-version filters and the ORDER BY, and binds @JimushoID, @NaibuID,
+-- @DenpyoDateFrom, @DenpyoDateTo and @InputKbn.
+-- The vouchers T are the client's M_ZaiShiwakeDenpyo rows dated in the range, deleted ones too (the screens read
+-- DeleteKbn). No code shows the points below, so the plainest readings are taken:
+-- TP: the previous version of a voucher. No table keeps one, so TP is an empty row source, and
+--   COALESCE(TP.PreRowVersion, T.RowVersion) is the voucher's own version.
+-- @InputKbn: every caller passes 0, and M_ZaiShiwakeDenpyo has no InputKbn column, so the text does not use it.
+-- Tsukisu: as in db/routines.sql UF_ZaiFwGetShiwakeTsukiMeisai, the month of UF_ZaiFwGetTsukiInfo (current year, KiKbn 1,
+--   with the three months after it) whose dates hold DenpyoDate: 13 for settlement vouchers (KessanKbn 2), else 1-12.
+--   DenpyoMonth is 13 for those, as the screens keep month 13 (083 frmZaiSwZaimu2InputBase.11.vb).
+-- Columns: the voucher's own columns, and the codes and names the screens put into a row they build themselves (083
+--   frmZaiSwZaimu2InputBase.11.vb GetInputAreaTannitsuDenpyo): account/sub-account display names (HyojiName) and codes,
+--   department codes, confirmation mark name, sticky note (M_ZaiFusen, FusenDeleteKbn when it has no colour), and the
+--   marks shown for deleted (çÌ) and settlement (åà, KessanKbn 1 or 2) vouchers; TanitsuUIKanriID, the row key, is the
+--   voucher's SerialNumber. Columns whose source no code shows are left out (NULL).
+SELECT T.SerialNumber AS TanitsuUIKanriID,
+       T.JimushoID,
+       T.NaibuID,
+       T.SerialNumber,
+       T.DeleteKbn,
+       CASE WHEN T.DeleteKbn = 1 THEN N'çÌ' END AS DeleteKbnName,
+       T.KessanKbn,
+       CASE WHEN T.KessanKbn IN ('1', '2') THEN N'åà' END AS KessanKbnName,
+       T.NaibuTorihikiKbn,
+       T.InputSortNumber,
+       T.DenpyoNumber,
+       M.Tsukisu AS Tsukisu,
+       YEAR(T.DenpyoDate) AS DenpyoYear,
+       CASE WHEN M.Tsukisu = 13 THEN 13 ELSE MONTH(T.DenpyoDate) END AS DenpyoMonth,
+       DAY(T.DenpyoDate) AS DenpyoDay,
+       T.DenpyoDate,
+       T.KariKamokuNaibuID,
+       T.KariHojoNaibuID,
+       T.KariBumonNaibuID,
+       KariK.KamokuCode AS KariKamokuCode,
+       KariH.HojoCode AS KariHojoCode,
+       KariB.BumonCode AS KariBumonCode,
+       T.KariInputKbn,
+       T.KariZeiritsuKbn,
+       T.KariKazeiKbn,
+       T.KariSeikyuKbn,
+       KariK.HyojiName AS KariKamokuName,
+       KariH.HyojiName AS KariHojoName,
+       T.KariHasseigaku,
+       T.KariKariUkeShohizei,
+       T.KariKariBaraiShohizei,
+       T.KashiKamokuNaibuID,
+       T.KashiHojoNaibuID,
+       T.KashiBumonNaibuID,
+       KashiK.KamokuCode AS KashiKamokuCode,
+       KashiH.HojoCode AS KashiHojoCode,
+       KashiB.BumonCode AS KashiBumonCode,
+       T.KashiInputKbn,
+       T.KashiZeiritsuKbn,
+       T.KashiKazeiKbn,
+       T.KashiSeikyuKbn,
+       KashiK.HyojiName AS KashiKamokuName,
+       KashiH.HyojiName AS KashiHojoName,
+       T.KashiHasseigaku,
+       T.KashiKariUkeShohizei,
+       T.KashiKariBaraiShohizei,
+       T.Kingaku,
+       T.Tekiyo,
+       T.KakuninMarkNaibuID,
+       KM.KakuninMarkName,
+       CAST(CASE WHEN F.FusenColorKbn IS NULL THEN 1 ELSE 0 END AS bit) AS FusenDeleteKbn,
+       F.FusenTitle,
+       F.FusenText,
+       F.FusenColorKbn,
+       T.InputStyleKbn,
+       T.ModeKbn,
+       T.TokureiName,
+       T.IsZeigakuOverWrite,
+       T.IsZeigakuDenpyoOmit,
+       T.RowVersion,
+       T.LastUpdateUserID,
+       T.LastUpdateTime
+  FROM M_ZaiShiwakeDenpyo AS T
+  LEFT JOIN (SELECT NULL AS SerialNumber, NULL AS PreRowVersion) AS TP ON TP.SerialNumber = T.SerialNumber
+  LEFT JOIN UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, 1) AS M
+    ON CAST(T.DenpyoDate AS datetime) BETWEEN M.KikanFrom AND M.KikanTo
+   AND ((M.Tsukisu = 13 AND T.KessanKbn = '2') OR (M.Tsukisu <> 13 AND ISNULL(T.KessanKbn, '') <> '2'))
+  LEFT JOIN M_ZaiKanjoKamoku AS KariK ON KariK.JimushoID = T.JimushoID AND KariK.NaibuID = T.NaibuID AND KariK.KamokuNaibuID = T.KariKamokuNaibuID
+  LEFT JOIN M_ZaiKanjoKamoku AS KashiK ON KashiK.JimushoID = T.JimushoID AND KashiK.NaibuID = T.NaibuID AND KashiK.KamokuNaibuID = T.KashiKamokuNaibuID
+  LEFT JOIN M_ZaiHojoKamoku AS KariH ON KariH.JimushoID = T.JimushoID AND KariH.NaibuID = T.NaibuID AND KariH.KamokuNaibuID = T.KariKamokuNaibuID AND KariH.HojoNaibuID = T.KariHojoNaibuID
+  LEFT JOIN M_ZaiHojoKamoku AS KashiH ON KashiH.JimushoID = T.JimushoID AND KashiH.NaibuID = T.NaibuID AND KashiH.KamokuNaibuID = T.KashiKamokuNaibuID AND KashiH.HojoNaibuID = T.KashiHojoNaibuID
+  LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS KariB ON KariB.JimushoID = T.JimushoID AND KariB.NaibuID = T.NaibuID AND KariB.BumonNaibuID = T.KariBumonNaibuID
+  LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS KashiB ON KashiB.JimushoID = T.JimushoID AND KashiB.NaibuID = T.NaibuID AND KashiB.BumonNaibuID = T.KashiBumonNaibuID
+  LEFT JOIN M_ZaiKakuninMark AS KM ON KM.JimushoID = T.JimushoID AND KM.NaibuID = T.NaibuID AND KM.KakuninMarkNaibuID = T.KakuninMarkNaibuID
+  LEFT JOIN M_ZaiFusen AS F ON F.JimushoID = T.JimushoID AND F.NaibuID = T.NaibuID AND F.SerialNumber = T.SerialNumber
+ WHERE T.JimushoID = @JimushoID
+   AND T.NaibuID = @NaibuID
+   AND CAST(T.DenpyoDate AS datetime) BETWEEN CAST(@DenpyoDateFrom AS datetime) AND CAST(@DenpyoDateTo AS datetime)

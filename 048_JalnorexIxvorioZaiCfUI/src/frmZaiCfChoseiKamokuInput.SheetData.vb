@@ -1,0 +1,16 @@
+' Written for this build: what the designer's sheet data of shtChoseiKamokuList (the .resx entry
+' "shtChoseiKamokuList.Data", which the ElTabelle stand-in can't read) gave the list, as far as the
+' screen's code names it: five columns, code (0), name (1), category (2), remarks (3) and the hidden
+' internal ID (4, "The hidden ID column"); the category cells are combos, whose items SetComboBox
+' fills (it casts row 0's editor to a ComboBoxEditor, .vb:1797).
+Partial Public Class frmZaiCfChoseiKamokuInput
+
+    ''' <summary>科目一覧シートを5列(区分列はコンボ)で始めます</summary>
+    Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+        Me.shtChoseiKamokuList.MaxColumns = ColKamokuNaibuID + 1
+        Me.shtChoseiKamokuList.Columns(ColKamokuNaibuID).Hidden = True
+        Me.shtChoseiKamokuList.Columns(ColKamokuKbn).Editor = New GrapeCity.Win.ElTabelle.Editors.ComboBoxEditor()
+        MyBase.OnLoad(e)
+    End Sub
+
+End Class

@@ -1,0 +1,22 @@
+' Written for this build: what the designer's sheet data of shtUserSetteiMenu (the .resx entry
+' "shtUserSetteiMenu.Data", which the ElTabelle stand-in can't read) gave the list, as far as the
+' screen's code names it: two halves of three columns, the fixed slot number (0 / 3), the select number
+' typed in (1 / 4) and the menu ID found for it (2 / 5) (frmZaiFwUserMenuSettei.vb:236-244, 981-993,
+' 1041-1046). The slots are the buttons of the user menu page the list fills (MenuNumber of
+' ZaiFwMenuPageUser, which stands in two columns of fifteen: 31-45 on the left, 51-65 on the right,
+' row by row), since MakeUserMenuDBData stores each row under its slot number and the page shows the
+' row of each button's MenuNumber.
+Partial Public Class frmZaiFwUserMenuSettei
+
+    ''' <summary>ユーザーメニュー一覧シートを 15 行 6 列(左 31～45、右 51～65 の枠)で始めます</summary>
+    Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+        Me.shtUserSetteiMenu.MaxColumns = 6
+        Me.shtUserSetteiMenu.MaxRows = 15
+        For row As Integer = 0 To 14
+            Me.shtUserSetteiMenu(0, row).Value = 31 + row
+            Me.shtUserSetteiMenu(3, row).Value = 51 + row
+        Next
+        MyBase.OnLoad(e)
+    End Sub
+
+End Class
