@@ -33,12 +33,17 @@ Public Class ZaiKsGokiTaihiSonnekiOutputEdit
         Dim customInfo As ZaiKsGokiTaihiOutputResultData = CType(Me.OutputInfo.Customize, ZaiKsGokiTaihiOutputResultData)
         Dim header As DataRow = customInfo.GokiTaihiHeaderDs.Tables(0).Rows(0)
         AddHeaderText("txtKomonsakiName", Convert.ToString(header("KomonsakiName")))
-        AddHeaderText("txtKikan", WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD")) & "　（単位：" & Convert.ToString(header("Tanni")) & "）")
+        AddHeaderText("txtKikan", KikanText(header) & "　（単位：" & Convert.ToString(header("Tanni")) & "）")
         ' 各期の列の見出しはヘッダのその期の年と見出し
         For i As Integer = 1 To 5
             SetColumnCaption("Kingaku" & i, WarekiText(header("Gengo" & i), header("Nen" & i), Nothing) & Convert.ToString(header("Midashi" & i)))
         Next
         Me.DataSource = customInfo.GokiTaihiMeisaiDs.Tables(0)
     End Sub
+
+    ''' <summary>ヘッダの期間（損益計算書は事業年度の自～至）。</summary>
+    Protected Overridable Function KikanText(ByVal header As DataRow) As String
+        Return WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD"))
+    End Function
 
 End Class

@@ -9,36 +9,16 @@ Imports Jalnorex.Ixvorio.Zai.Ks.Data
 ''' </summary>
 <ClassVersion("1.0.0")>
 Public Class ZaiKsGokiTaihiTaishakuOutputEdit
-    Inherits ZaiFwListOutputEditBase
+    Inherits ZaiKsGokiTaihiSonnekiOutputEdit
 
     Public Sub New()
         MyBase.New()
-        Category = ZaiFwConst.Category.Gt
-        Me.PageSettings.Orientation = GrapeCity.ActiveReports.Document.Section.PageOrientation.Landscape
-        Me.PageSettings.PaperWidth = 11.69306!
-        Me.PageSettings.PaperHeight = 8.268056!
-        Me.PrintWidth = 10.8!
-        Me.lblTitle.Width = 10.8!
         SetTitle("五期対比貸借対照表")
-        AddColumn("KamokuName", "科目", "KamokuName", 1.6!, "")
-        For i As Integer = 1 To 5
-            AddColumn("Kingaku" & i, CStr(i), "Kingaku" & i, 0.95!, "#,##0")
-            AddColumn("Koseihi" & i, "構成比(%)", "Koseihi" & i, 0.6!, "#,##0.0")
-        Next
-        AddColumn("ZenkiZogenKingaku", "前期増減", "ZenkiZogenKingaku", 0.95!, "#,##0")
-        AddColumn("ZenkiZogenHiritsu", "前年比(%)", "ZenkiZogenHiritsu", 0.5!, "#,##0.0")
     End Sub
 
-    Private Sub ZaiKsGokiTaihiTaishakuOutputEdit_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
-        Dim customInfo As ZaiKsGokiTaihiOutputResultData = CType(Me.OutputInfo.Customize, ZaiKsGokiTaihiOutputResultData)
-        Dim header As DataRow = customInfo.GokiTaihiHeaderDs.Tables(0).Rows(0)
-        AddHeaderText("txtKomonsakiName", Convert.ToString(header("KomonsakiName")))
-        AddHeaderText("txtKikan", WarekiText(header("TeishutsuGengo"), header("TeishutsuNen"), header("TeishutsuTsuki"), header("TeishutsuNichi")) & "　（単位：" & Convert.ToString(header("Tanni")) & "）")
-        ' 各期の列の見出しはヘッダのその期の年と見出し
-        For i As Integer = 1 To 5
-            SetColumnCaption("Kingaku" & i, WarekiText(header("Gengo" & i), header("Nen" & i), Nothing) & Convert.ToString(header("Midashi" & i)))
-        Next
-        Me.DataSource = customInfo.GokiTaihiMeisaiDs.Tables(0)
-    End Sub
+    ''' <summary>ヘッダの期間（貸借対照表は提出日）。</summary>
+    Protected Overrides Function KikanText(ByVal header As DataRow) As String
+        Return WarekiText(header("TeishutsuGengo"), header("TeishutsuNen"), header("TeishutsuTsuki"), header("TeishutsuNichi"))
+    End Function
 
 End Class
