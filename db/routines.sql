@@ -1724,7 +1724,8 @@ SELECT ISNULL(SUM(CASE WHEN B.KazeiKbn BETWEEN 10 AND 16 THEN B.ZeinukiKingaku W
 GO
 
 -- UP_ZaiShGetShohizeiErrCheck: the consumption-tax errors of the live vouchers of the months @fromMonth-@toMonth of the year
--- @kiKbn (the months of UF_ZaiFwGetTsukiInfo; month 13 the settlement vouchers), one row per voucher side in error, in the
+-- @kiKbn (months as the screens pass them, Tsuki, taken from the Tsukisu of the one to that of the other in the months of
+-- UF_ZaiFwGetTsukiInfo; month 13 the settlement vouchers), one row per voucher side in error, in the
 -- columns of C_ZaiShohizeiErrorListOutputMeisai (the voucher's columns, GyoKbn 1, ShiwakeSerialNumber, the month Tsukisu and
 -- Tsuki, the day Hi, the account codes and names of both sides), ordered by pattern, month, date and entry order. Patterns
 -- (ErrPatternID): 1 a side whose tax category is not one of the client's (M_ZaiKazeiKbn); 2 a side of a category with tax
@@ -1741,7 +1742,7 @@ CREATE PROCEDURE UP_ZaiShGetShohizeiErrCheck
 AS
 SELECT E.ErrPatternID, 1 AS GyoKbn, D.SerialNumber AS ShiwakeSerialNumber, T.Tsukisu, T.Tsuki AS Tsuki, DAY(D.DenpyoDate) AS Hi,
        CAST(T.KiKbn AS nvarchar(2)) AS KiKbn,
-       D.JimushoID, D.NaibuID, D.SerialNumber, D.DeleteKbn, D.KessanKbn, D.NaibuTorihikiKbn, D.InputSortNumber, D.DenpyoNumber, D.DenpyoDate,
+       D.DeleteKbn, D.KessanKbn, D.NaibuTorihikiKbn, D.InputSortNumber, D.DenpyoNumber, D.DenpyoDate,
        D.KariKamokuNaibuID, D.KariHojoNaibuID, D.KariBumonNaibuID, D.KariKingaku, D.KariHasseigaku, D.KariKariUkeShohizei,
        D.KariKariBaraiShohizei, D.KariInputKbn, D.KariZeiritsuKbn, D.KariKazeiKbn, D.KariSeikyuKbn,
        D.KashiKamokuNaibuID, D.KashiHojoNaibuID, D.KashiBumonNaibuID, D.KashiKingaku, D.KashiHasseigaku, D.KashiKariUkeShohizei,
@@ -1752,7 +1753,9 @@ SELECT E.ErrPatternID, 1 AS GyoKbn, D.SerialNumber AS ShiwakeSerialNumber, T.Tsu
        KashiK.KamokuCode AS KashiKamokuCode, KashiK.KamokuName AS KashiKamokuName, KashiK.HyojiName AS KashiHyojiName
   FROM M_ZaiShiwakeDenpyo AS D
   JOIN UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @kiKbn) AS T
-    ON T.KiKbn = CAST(@kiKbn AS int) AND T.Tsukisu BETWEEN @fromMonth AND @toMonth
+    ON T.KiKbn = CAST(@kiKbn AS int)
+   AND T.Tsukisu BETWEEN (SELECT F.Tsukisu FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @kiKbn) AS F WHERE F.KiKbn = CAST(@kiKbn AS int) AND F.Tsuki = @fromMonth)
+                     AND (SELECT E.Tsukisu FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @kiKbn) AS E WHERE E.KiKbn = CAST(@kiKbn AS int) AND E.Tsuki = @toMonth)
    AND CAST(D.DenpyoDate AS datetime) BETWEEN T.KikanFrom AND T.KikanTo
    AND ((T.Tsukisu = 13 AND D.KessanKbn = '2') OR (T.Tsukisu <> 13 AND ISNULL(D.KessanKbn, '0') <> '2'))
   JOIN (SELECT 1 AS ErrPatternID UNION ALL SELECT 2) AS E
@@ -2677,9 +2680,13 @@ GO
 -- the year after it ('0'): the monthly debit and credit totals (months 1-13, with and without the settlement vouchers) of
 -- every account (M_ZaiKamokuZandaka) and sub-account (M_ZaiHojoZandaka), keeping their opening balances (KishuZandaka), and
 -- of every department and account (M_ZaiBumonKamokuZandaka) and department, account and sub-account
--- (M_ZaiBumonHojoKamokuZandaka) the journal names, as UF_ZaiFwGetShiwakeTsukiMeisai sorts the vouchers into months. Every
--- month is recalculated, so the month ranges and @ModeFlg (0 opening, 1 carry-forward month, 2 monthly, 3 departments) ask
--- for no less than is done; @HojinKojinKbn is taken and not used.
+-- (M_ZaiBumonHojoKamokuZandaka) the journal names, as UF_ZaiFwGetShiwakeTsukiMeisai sorts the vouchers into months; with
+-- @ModeFlg 1 (054 ZaiFwPjGenkaCalcLogic's project calculation, 007 ZaiFwPjCalcDac.ProjectCalc) also the monthly totals of
+-- each project (KyotsuhiBumon 5) and indirect-cost (6) department and account, one row per month (M_ZaiProjectKamokuZandaka,
+-- month 0, the opening row, kept); the allocation of indirect costs to projects (M_ZaiProjectHaifuHassei) is not in the
+-- code and is not made. Every month is recalculated, so the month ranges and the other @ModeFlg values (0 opening, 2
+-- monthly, 3 departments; 024's doc also names 1 the carry-forward month, which no caller passes) ask for no less than is
+-- done; @HojinKojinKbn is taken and not used.
 CREATE PROCEDURE UP_ZaiFw2ZandakaCalc
     @JimushoID nvarchar(20),
     @NaibuID int,
@@ -2957,6 +2964,22 @@ SELECT @JimushoID, @NaibuID, L.BumonNaibuID, L.KamokuNaibuID, L.HojoNaibuID, CAS
                   FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, 0) AS L0) AS L
  WHERE L.BumonNaibuID IS NOT NULL AND L.BumonNaibuID <> 0 AND L.HojoNaibuID IS NOT NULL AND L.HojoNaibuID <> 0
  GROUP BY L.BumonNaibuID, L.KamokuNaibuID, L.HojoNaibuID, L.KiKbnN;
+IF @ModeFlg = 1
+BEGIN
+DELETE FROM M_ZaiProjectKamokuZandaka WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND KiKbn IN ('0', '1') AND Tsukisu <> 0;
+INSERT INTO M_ZaiProjectKamokuZandaka (JimushoID, NaibuID, BumonNaibuID, KamokuNaibuID, KiKbn, Tsukisu, KarikataHasseiGakuKessanNashi, KashikataHasseiGakuKessanNashi, KarikataHasseiGaku, KashikataHasseiGaku, LastUpdateUserID, LastUpdateTime)
+SELECT @JimushoID, @NaibuID, L.BumonNaibuID, L.KamokuNaibuID, CAST(L.KiKbnN AS nvarchar(2)), L.Tsukisu,
+       ISNULL(SUM(CASE WHEN L.KessanNashi = 1 THEN L.Kari END), 0), ISNULL(SUM(CASE WHEN L.KessanNashi = 1 THEN L.Kashi END), 0),
+       ISNULL(SUM(L.Kari), 0), ISNULL(SUM(L.Kashi), 0), @UpdateUserID, GETDATE()
+  FROM (SELECT 1 AS KiKbnN, L1.KamokuNaibuID, L1.BumonNaibuID, L1.Tsukisu, L1.KessanNashi, L1.Kari, L1.Kashi
+                  FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, 1) AS L1
+                UNION ALL
+                SELECT 0, L0.KamokuNaibuID, L0.BumonNaibuID, L0.Tsukisu, L0.KessanNashi, L0.Kari, L0.Kashi
+                  FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, 0) AS L0) AS L
+  JOIN M_CmmZaiKomonsakiBumonInfo AS B ON B.JimushoID = @JimushoID AND B.NaibuID = @NaibuID AND B.BumonNaibuID = L.BumonNaibuID
+                                     AND B.KyotsuhiBumon IN ('5', '6')
+ GROUP BY L.BumonNaibuID, L.KamokuNaibuID, L.KiKbnN, L.Tsukisu;
+END
 GO
 
 
@@ -3190,10 +3213,13 @@ GO
 
 
 -- UP_ZaiSwShiwakeWriteKariDBToHonDB: after an entry was cut off, writes the vouchers the users of @UserID (one user or a
--- comma-separated list) left in the entry table (T_ZaiShiwakeDenpyoTemp, by LastUpdateUserID) to the journal
+-- comma-separated list; none, as the journal screens pass when they close (084 ZaiSwShiwakeDataWriteLogic
+-- .ShiwakeWriteKariDBToHonDB), is the calling user @UpdateUserID) left in the entry table (T_ZaiShiwakeDenpyoTemp, by
+-- LastUpdateUserID) to the journal
 -- (M_ZaiShiwakeDenpyo): a voucher with a SerialNumber replaces that journal row, a new one gets the client's next serial
 -- numbers in entry order; the entry rows and their notes and history (T_ZaiFusenTemp, T_ZaiHistoryTemp) are removed. The
--- result (the table SerialNumberData) lists the SerialNumber of every voucher written. @HojinKojinKbn and @ProcessKbn are
+-- result (the table SerialNumberData) lists the JimushoID, NaibuID and SerialNumber of every voucher written (083
+-- frmZaiSwShiwakeInputBase.8.vb reads the three). @HojinKojinKbn and @ProcessKbn are
 -- taken and not used.
 CREATE PROCEDURE UP_ZaiSwShiwakeWriteKariDBToHonDB
     @JimushoID nvarchar(20),
@@ -3209,7 +3235,8 @@ SELECT T.DenpyoKanriNumber,
                  + ROW_NUMBER() OVER (PARTITION BY CASE WHEN ISNULL(T.SerialNumber, 0) > 0 THEN 1 ELSE 0 END ORDER BY T.InputSortNumber, T.DenpyoKanriNumber) END AS SerialNumber
   INTO #Restore
   FROM T_ZaiShiwakeDenpyoTemp AS T
- WHERE T.JimushoID = @JimushoID AND T.NaibuID = @NaibuID AND T.LastUpdateUserID IN (SELECT U.Item FROM UF_FwkSplitText(@UserID) AS U);
+ WHERE T.JimushoID = @JimushoID AND T.NaibuID = @NaibuID
+   AND (T.LastUpdateUserID IN (SELECT U.Item FROM UF_FwkSplitText(@UserID) AS U) OR (ISNULL(@UserID, '') = '' AND T.LastUpdateUserID = @UpdateUserID));
 DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND SerialNumber IN (SELECT R.SerialNumber FROM #Restore AS R);
 INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, NaibuTorihikiKbn, InputSortNumber, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariBumonNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, KashiKamokuNaibuID, KashiHojoNaibuID, KashiBumonNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, KakuninMarkNaibuID, InputStyleKbn, ModeKbn, TokureiName, IsZeigakuOverWrite, IsZeigakuDenpyoOmit, LastUpdateUserID, LastUpdateTime)
 SELECT T.JimushoID, T.NaibuID, R.SerialNumber, T.DeleteKbn, T.KessanKbn, T.NaibuTorihikiKbn, T.InputSortNumber, T.DenpyoNumber, T.DenpyoDate, T.KariKamokuNaibuID, T.KariHojoNaibuID, T.KariBumonNaibuID, T.KariKingaku, T.KariHasseigaku, T.KariKariUkeShohizei, T.KariKariBaraiShohizei, T.KariInputKbn, T.KariZeiritsuKbn, T.KariKazeiKbn, T.KariSeikyuKbn, T.KashiKamokuNaibuID, T.KashiHojoNaibuID, T.KashiBumonNaibuID, T.KashiKingaku, T.KashiHasseigaku, T.KashiKariUkeShohizei, T.KashiKariBaraiShohizei, T.KashiInputKbn, T.KashiZeiritsuKbn, T.KashiKazeiKbn, T.KashiSeikyuKbn, T.Kingaku, T.Tekiyo, T.KakuninMarkNaibuID, T.InputStyleKbn, T.ModeKbn, T.TokureiName, T.IsZeigakuOverWrite, T.IsZeigakuDenpyoOmit, @UpdateUserID, GETDATE()
@@ -3219,7 +3246,7 @@ SELECT T.JimushoID, T.NaibuID, R.SerialNumber, T.DeleteKbn, T.KessanKbn, T.Naibu
 DELETE FROM T_ZaiFusenTemp WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND DenpyoKanriNumber IN (SELECT R.DenpyoKanriNumber FROM #Restore AS R);
 DELETE FROM T_ZaiHistoryTemp WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND DenpyoKanriNumber IN (SELECT R.DenpyoKanriNumber FROM #Restore AS R);
 DELETE FROM T_ZaiShiwakeDenpyoTemp WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND DenpyoKanriNumber IN (SELECT R.DenpyoKanriNumber FROM #Restore AS R);
-SELECT R.SerialNumber FROM #Restore AS R ORDER BY R.SerialNumber;
+SELECT @JimushoID AS JimushoID, @NaibuID AS NaibuID, R.SerialNumber FROM #Restore AS R ORDER BY R.SerialNumber;
 DROP TABLE #Restore;
 GO
 
@@ -3440,7 +3467,9 @@ GO
 
 
 -- UP_ZaiFw2DenpyoSearch: the voucher search, in the columns of C_ZaiShiwakeSearchKekkaInfo (the voucher's columns, and the
--- codes and names of the accounts, sub-accounts, departments, tax categories and rates of both sides). Conditions, each left
+-- codes and names of the accounts, sub-accounts, departments, tax categories and rates of both sides, and the voucher's
+-- year and month KiKbn/Tsukisu in the current year's months, 13 for a settlement voucher, as 031 ZaiFw2DenpyoSearchLogic
+-- sets them for its other searches; 084 ZaiSwCheckListOutputCreateLogic reads them). Conditions, each left
 -- out when not given (0, -1, '' or NULL): the dates @DenpyoDateYear/Month/DayFrom-To (month 13, the settlement month, on the
 -- dates of month 12); the debit and the credit account (and sub-account) code ranges, joined by @KariRonriKbn ('0' or, '1'
 -- and) when both are given; settlement vouchers (@KessanShiwakeKbn '0' with, '1' without, '2' only them); the voucher number
@@ -3493,8 +3522,12 @@ SELECT D.JimushoID, D.NaibuID, D.SerialNumber, D.DeleteKbn, D.KessanKbn, D.Naibu
        KashiC.HyojiName2 AS KashiKazeiKbnName2,
        KashiC.HyojiName3 AS KashiKazeiKbnName3,
        KashiZ.Zeiritsu AS KashiZeiritsu,
-       KashiZ.ZeiritsuName AS KashiZeiritsuName
+       KashiZ.ZeiritsuName AS KashiZeiritsuName,
+       T.KiKbn AS KiKbn,
+       T.Tsukisu AS Tsukisu
   FROM M_ZaiShiwakeDenpyo AS D
+  LEFT JOIN UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, 1) AS T ON CAST(D.DenpyoDate AS datetime) BETWEEN T.KikanFrom AND T.KikanTo
+        AND ((T.Tsukisu = 13 AND T.KiKbn = 1 AND D.KessanKbn = '2') OR (NOT (T.Tsukisu = 13 AND T.KiKbn = 1) AND ISNULL(D.KessanKbn, '0') <> '2'))
   LEFT JOIN M_ZaiKanjoKamoku AS KariK ON KariK.JimushoID = D.JimushoID AND KariK.NaibuID = D.NaibuID AND KariK.KamokuNaibuID = D.KariKamokuNaibuID
   LEFT JOIN M_ZaiHojoKamoku AS KariH ON KariH.JimushoID = D.JimushoID AND KariH.NaibuID = D.NaibuID AND KariH.KamokuNaibuID = D.KariKamokuNaibuID AND KariH.HojoNaibuID = D.KariHojoNaibuID
   LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS KariB ON KariB.JimushoID = D.JimushoID AND KariB.NaibuID = D.NaibuID AND KariB.BumonNaibuID = D.KariBumonNaibuID
@@ -3509,8 +3542,8 @@ SELECT D.JimushoID, D.NaibuID, D.SerialNumber, D.DeleteKbn, D.KessanKbn, D.Naibu
    AND (ISNULL(@DeleteKbn, '') NOT IN ('0', '1') OR D.DeleteKbn = CAST(@DeleteKbn AS int))
    AND (ISNULL(@DenpyoDateYearFrom, 0) = 0 OR CAST(D.DenpyoDate AS datetime) >= DATEADD(day, @DenpyoDateDayFrom - 1, DATEADD(month, CASE WHEN @DenpyoDateMonthFrom > 12 THEN 12 ELSE @DenpyoDateMonthFrom END - 1, DATEADD(year, @DenpyoDateYearFrom - 1900, CAST('1900-01-01' AS datetime)))))
    AND (ISNULL(@DenpyoDateYearTo, 0) = 0 OR CAST(D.DenpyoDate AS datetime) <= DATEADD(day, @DenpyoDateDayTo - 1, DATEADD(month, CASE WHEN @DenpyoDateMonthTo > 12 THEN 12 ELSE @DenpyoDateMonthTo END - 1, DATEADD(year, @DenpyoDateYearTo - 1900, CAST('1900-01-01' AS datetime)))))
-   AND ((NOT (@KariKamokuCodeFrom <> 0 OR @KariKamokuCodeTo <> 0) AND NOT (@KashiKamokuCodeFrom <> 0 OR @KashiKamokuCodeTo <> 0)) OR ((@KariKamokuCodeFrom <> 0 OR @KariKamokuCodeTo <> 0) AND NOT (@KashiKamokuCodeFrom <> 0 OR @KashiKamokuCodeTo <> 0) AND ((@KariKamokuCodeFrom = 0 OR KariK.KamokuCode > @KariKamokuCodeFrom OR (KariK.KamokuCode = @KariKamokuCodeFrom AND (ISNULL(@KariHojoCodeFrom, '') = '' OR KariH.HojoCode >= @KariHojoCodeFrom))) AND (@KariKamokuCodeTo = 0 OR KariK.KamokuCode < @KariKamokuCodeTo OR (KariK.KamokuCode = @KariKamokuCodeTo AND (ISNULL(@KariHojoCodeTo, '') = '' OR KariH.HojoCode <= @KariHojoCodeTo))))) OR ((@KashiKamokuCodeFrom <> 0 OR @KashiKamokuCodeTo <> 0) AND NOT (@KariKamokuCodeFrom <> 0 OR @KariKamokuCodeTo <> 0) AND ((@KashiKamokuCodeFrom = 0 OR KashiK.KamokuCode > @KashiKamokuCodeFrom OR (KashiK.KamokuCode = @KashiKamokuCodeFrom AND (ISNULL(@KashiHojoCodeFrom, '') = '' OR KashiH.HojoCode >= @KashiHojoCodeFrom))) AND (@KashiKamokuCodeTo = 0 OR KashiK.KamokuCode < @KashiKamokuCodeTo OR (KashiK.KamokuCode = @KashiKamokuCodeTo AND (ISNULL(@KashiHojoCodeTo, '') = '' OR KashiH.HojoCode <= @KashiHojoCodeTo)))))
-        OR ((@KariKamokuCodeFrom <> 0 OR @KariKamokuCodeTo <> 0) AND (@KashiKamokuCodeFrom <> 0 OR @KashiKamokuCodeTo <> 0) AND ((@KariRonriKbn = '1' AND ((@KariKamokuCodeFrom = 0 OR KariK.KamokuCode > @KariKamokuCodeFrom OR (KariK.KamokuCode = @KariKamokuCodeFrom AND (ISNULL(@KariHojoCodeFrom, '') = '' OR KariH.HojoCode >= @KariHojoCodeFrom))) AND (@KariKamokuCodeTo = 0 OR KariK.KamokuCode < @KariKamokuCodeTo OR (KariK.KamokuCode = @KariKamokuCodeTo AND (ISNULL(@KariHojoCodeTo, '') = '' OR KariH.HojoCode <= @KariHojoCodeTo)))) AND ((@KashiKamokuCodeFrom = 0 OR KashiK.KamokuCode > @KashiKamokuCodeFrom OR (KashiK.KamokuCode = @KashiKamokuCodeFrom AND (ISNULL(@KashiHojoCodeFrom, '') = '' OR KashiH.HojoCode >= @KashiHojoCodeFrom))) AND (@KashiKamokuCodeTo = 0 OR KashiK.KamokuCode < @KashiKamokuCodeTo OR (KashiK.KamokuCode = @KashiKamokuCodeTo AND (ISNULL(@KashiHojoCodeTo, '') = '' OR KashiH.HojoCode <= @KashiHojoCodeTo))))) OR (ISNULL(@KariRonriKbn, '0') <> '1' AND (((@KariKamokuCodeFrom = 0 OR KariK.KamokuCode > @KariKamokuCodeFrom OR (KariK.KamokuCode = @KariKamokuCodeFrom AND (ISNULL(@KariHojoCodeFrom, '') = '' OR KariH.HojoCode >= @KariHojoCodeFrom))) AND (@KariKamokuCodeTo = 0 OR KariK.KamokuCode < @KariKamokuCodeTo OR (KariK.KamokuCode = @KariKamokuCodeTo AND (ISNULL(@KariHojoCodeTo, '') = '' OR KariH.HojoCode <= @KariHojoCodeTo)))) OR ((@KashiKamokuCodeFrom = 0 OR KashiK.KamokuCode > @KashiKamokuCodeFrom OR (KashiK.KamokuCode = @KashiKamokuCodeFrom AND (ISNULL(@KashiHojoCodeFrom, '') = '' OR KashiH.HojoCode >= @KashiHojoCodeFrom))) AND (@KashiKamokuCodeTo = 0 OR KashiK.KamokuCode < @KashiKamokuCodeTo OR (KashiK.KamokuCode = @KashiKamokuCodeTo AND (ISNULL(@KashiHojoCodeTo, '') = '' OR KashiH.HojoCode <= @KashiHojoCodeTo)))))))))
+   AND ((NOT (@KariKamokuCodeFrom > 0 OR @KariKamokuCodeTo > 0) AND NOT (@KashiKamokuCodeFrom > 0 OR @KashiKamokuCodeTo > 0)) OR ((@KariKamokuCodeFrom > 0 OR @KariKamokuCodeTo > 0) AND NOT (@KashiKamokuCodeFrom > 0 OR @KashiKamokuCodeTo > 0) AND ((@KariKamokuCodeFrom <= 0 OR KariK.KamokuCode > @KariKamokuCodeFrom OR (KariK.KamokuCode = @KariKamokuCodeFrom AND (ISNULL(@KariHojoCodeFrom, '') = '' OR KariH.HojoCode >= @KariHojoCodeFrom))) AND (@KariKamokuCodeTo <= 0 OR KariK.KamokuCode < @KariKamokuCodeTo OR (KariK.KamokuCode = @KariKamokuCodeTo AND (ISNULL(@KariHojoCodeTo, '') = '' OR KariH.HojoCode <= @KariHojoCodeTo))))) OR ((@KashiKamokuCodeFrom > 0 OR @KashiKamokuCodeTo > 0) AND NOT (@KariKamokuCodeFrom > 0 OR @KariKamokuCodeTo > 0) AND ((@KashiKamokuCodeFrom <= 0 OR KashiK.KamokuCode > @KashiKamokuCodeFrom OR (KashiK.KamokuCode = @KashiKamokuCodeFrom AND (ISNULL(@KashiHojoCodeFrom, '') = '' OR KashiH.HojoCode >= @KashiHojoCodeFrom))) AND (@KashiKamokuCodeTo <= 0 OR KashiK.KamokuCode < @KashiKamokuCodeTo OR (KashiK.KamokuCode = @KashiKamokuCodeTo AND (ISNULL(@KashiHojoCodeTo, '') = '' OR KashiH.HojoCode <= @KashiHojoCodeTo)))))
+        OR ((@KariKamokuCodeFrom > 0 OR @KariKamokuCodeTo > 0) AND (@KashiKamokuCodeFrom > 0 OR @KashiKamokuCodeTo > 0) AND ((@KariRonriKbn = '1' AND ((@KariKamokuCodeFrom <= 0 OR KariK.KamokuCode > @KariKamokuCodeFrom OR (KariK.KamokuCode = @KariKamokuCodeFrom AND (ISNULL(@KariHojoCodeFrom, '') = '' OR KariH.HojoCode >= @KariHojoCodeFrom))) AND (@KariKamokuCodeTo <= 0 OR KariK.KamokuCode < @KariKamokuCodeTo OR (KariK.KamokuCode = @KariKamokuCodeTo AND (ISNULL(@KariHojoCodeTo, '') = '' OR KariH.HojoCode <= @KariHojoCodeTo)))) AND ((@KashiKamokuCodeFrom <= 0 OR KashiK.KamokuCode > @KashiKamokuCodeFrom OR (KashiK.KamokuCode = @KashiKamokuCodeFrom AND (ISNULL(@KashiHojoCodeFrom, '') = '' OR KashiH.HojoCode >= @KashiHojoCodeFrom))) AND (@KashiKamokuCodeTo <= 0 OR KashiK.KamokuCode < @KashiKamokuCodeTo OR (KashiK.KamokuCode = @KashiKamokuCodeTo AND (ISNULL(@KashiHojoCodeTo, '') = '' OR KashiH.HojoCode <= @KashiHojoCodeTo))))) OR (ISNULL(@KariRonriKbn, '0') <> '1' AND (((@KariKamokuCodeFrom <= 0 OR KariK.KamokuCode > @KariKamokuCodeFrom OR (KariK.KamokuCode = @KariKamokuCodeFrom AND (ISNULL(@KariHojoCodeFrom, '') = '' OR KariH.HojoCode >= @KariHojoCodeFrom))) AND (@KariKamokuCodeTo <= 0 OR KariK.KamokuCode < @KariKamokuCodeTo OR (KariK.KamokuCode = @KariKamokuCodeTo AND (ISNULL(@KariHojoCodeTo, '') = '' OR KariH.HojoCode <= @KariHojoCodeTo)))) OR ((@KashiKamokuCodeFrom <= 0 OR KashiK.KamokuCode > @KashiKamokuCodeFrom OR (KashiK.KamokuCode = @KashiKamokuCodeFrom AND (ISNULL(@KashiHojoCodeFrom, '') = '' OR KashiH.HojoCode >= @KashiHojoCodeFrom))) AND (@KashiKamokuCodeTo <= 0 OR KashiK.KamokuCode < @KashiKamokuCodeTo OR (KashiK.KamokuCode = @KashiKamokuCodeTo AND (ISNULL(@KashiHojoCodeTo, '') = '' OR KashiH.HojoCode <= @KashiHojoCodeTo)))))))))
    AND (ISNULL(@KessanShiwakeKbn, '0') = '0' OR (@KessanShiwakeKbn = '1' AND ISNULL(D.KessanKbn, '0') <> '2') OR (@KessanShiwakeKbn = '2' AND D.KessanKbn = '2'))
    AND (ISNULL(@DenpyoNumberFrom, 0) = 0 OR D.DenpyoNumber >= @DenpyoNumberFrom)
    AND (ISNULL(@DenpyoNumberTo, 0) = 0 OR D.DenpyoNumber <= @DenpyoNumberTo)
@@ -3539,7 +3572,8 @@ GO
 -- Ji..., the other side Aite..., the amount and the side's tax in MotoKari/Kashi...Kingaku by the own side,
 -- JiKariKashiFlg '0' debit, '1' credit), in date and entry order (MotochoSortKey). Accounts: all (@OutPutKamoku 0), the
 -- code range @JiKamokuCodeFrom-To with the sub-account codes at its ends (1), or the listed @JiShiteiKamoku/Hojo (2);
--- departments within @JiBumonCodeFrom-To when given. Zandaka is left to the caller; the colour, total-transfer and
+-- departments within @JiBumonCodeFrom-To when given (per department, 3 and 4, only the sides that name a department of the
+-- client: 060 frmZaiBmMotochoOutput builds a page per department). Zandaka is left to the caller; the colour, total-transfer and
 -- @outputKbn switches are taken and not used.
 CREATE PROCEDURE UP_ZaiGtGetMotochoData
     @JimushoID nvarchar(20),
@@ -3632,6 +3666,7 @@ Line AS (
             OR (@OutPutKamoku = 2 AND ((K.KamokuCode = @JiShiteiKamoku01 AND (ISNULL(@JiShiteiHojo01, '') = '' OR ISNULL(H.HojoCode, '') = @JiShiteiHojo01)) OR (K.KamokuCode = @JiShiteiKamoku02 AND (ISNULL(@JiShiteiHojo02, '') = '' OR ISNULL(H.HojoCode, '') = @JiShiteiHojo02)) OR (K.KamokuCode = @JiShiteiKamoku03 AND (ISNULL(@JiShiteiHojo03, '') = '' OR ISNULL(H.HojoCode, '') = @JiShiteiHojo03)) OR (K.KamokuCode = @JiShiteiKamoku04 AND (ISNULL(@JiShiteiHojo04, '') = '' OR ISNULL(H.HojoCode, '') = @JiShiteiHojo04)) OR (K.KamokuCode = @JiShiteiKamoku05 AND (ISNULL(@JiShiteiHojo05, '') = '' OR ISNULL(H.HojoCode, '') = @JiShiteiHojo05)) OR (K.KamokuCode = @JiShiteiKamoku06 AND (ISNULL(@JiShiteiHojo06, '') = '' OR ISNULL(H.HojoCode, '') = @JiShiteiHojo06)) OR (K.KamokuCode = @JiShiteiKamoku07 AND (ISNULL(@JiShiteiHojo07, '') = '' OR ISNULL(H.HojoCode, '') = @JiShiteiHojo07)) OR (K.KamokuCode = @JiShiteiKamoku08 AND (ISNULL(@JiShiteiHojo08, '') = '' OR ISNULL(H.HojoCode, '') = @JiShiteiHojo08)) OR (K.KamokuCode = @JiShiteiKamoku09 AND (ISNULL(@JiShiteiHojo09, '') = '' OR ISNULL(H.HojoCode, '') = @JiShiteiHojo09)) OR (K.KamokuCode = @JiShiteiKamoku10 AND (ISNULL(@JiShiteiHojo10, '') = '' OR ISNULL(H.HojoCode, '') = @JiShiteiHojo10)))))
        AND (ISNULL(@JiBumonCodeFrom, '') = '' OR B.BumonCode >= @JiBumonCodeFrom)
        AND (ISNULL(@JiBumonCodeTo, '') = '' OR B.BumonCode <= @JiBumonCodeTo)
+       AND (@syoriKbn NOT IN (3, 4) OR B.BumonNaibuID IS NOT NULL)
 ),
 Result AS (
     SELECT 1 AS Syubetsu, L.JiKamokuNaibuID, L.GHojo, L.GBumon, CASE WHEN @syoriKbn = 4 THEN L.GTsuki ELSE @FromTsuki END AS Tsukisuu,

@@ -4215,10 +4215,12 @@ CREATE TABLE [M_ZaiProjectHaifuHassei] (
     [JimushoID] nvarchar(20) NULL,
     [NaibuID] int NULL,
     [BumonNaibuID] int NULL,
+    [KansetsuhiNaibuID] int NULL,
     [KamokuNaibuID] int NULL,
     [KiKbn] nvarchar(2) NULL,
     [Tsukisu] int NULL,
     [HaifuHasseiGaku] decimal(15,0) NULL,
+    [HaifuHasseiGakuKessanNashi] decimal(15,0) NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL
@@ -5388,8 +5390,11 @@ GO
 -- V_ZaiShiwakeDenpyoOutput: the vouchers as the output readers take them (007 VZaiShiwakeDenpyoOutputDac, 024
 -- ZaiFw2ShiwakeDenpyoDac, 025 ZaiSwNikkeiHyoDac, 012 ZaiKsKessanHokokushoDac, 031 ZaiFw2DenpyoSearchLogic, 051 Hj totals):
 -- a view here too, over M_ZaiShiwakeDenpyo with the codes and names of each side's account, sub-account and department
--- (the columns of VZaiShiwakeDenpyoData that come from those masters). The typed set's other columns (tax and invoice
--- names, output amounts, notes) are not in it: how the original view derived them is not in the code.
+-- (the columns of VZaiShiwakeDenpyoData that come from those masters). The output amounts OutputKari/KashiKingaku are each
+-- side's posted amount Kari/KashiHasseigaku (lead's reading, 04:36: 051 adds the side's tax on top only with direct
+-- posting, so the output amount is the one without it); IsMenzei is the client's tax-exempt state as 042 ZaiShohizeiSetting
+-- reads it (KazeiKbn '0' and no tax calculation for the exempt, MenzeiShohizeiCalcKbn). The typed set's other columns (tax
+-- and invoice names, output tax amounts, notes) are not in it: how the original view derived them is not in the code.
 CREATE VIEW V_ZaiShiwakeDenpyoOutput AS
 SELECT D.*,
        RK.KamokuCode AS KariKamokuCode, RK.KamokuCodeChar AS KariKamokuCodeChar, RK.KamokuName AS KariKamokuName,
@@ -5399,8 +5404,13 @@ SELECT D.*,
        SK.KamokuCode AS KashiKamokuCode, SK.KamokuCodeChar AS KashiKamokuCodeChar, SK.KamokuName AS KashiKamokuName,
        SK.HyojiName AS KashiHyojiName, SK.YosoKbn AS KashiYosoKbn, SK.KariKashiKbn AS KashiKariKashiKbn, SK.TotalSeifuKbn AS KashiTotalSeifuKbn,
        SH.HojoCode AS KashiHojoCode, SH.HojoName AS KashiHojoName, SH.HyojiName AS KashiHojoHyojiName,
-       SB.BumonCode AS KashiBumonCode, SB.BumonName AS KashiBumonName
+       SB.BumonCode AS KashiBumonCode, SB.BumonName AS KashiBumonName,
+       RK.HojoShiyoKbn AS KariHojoShiyoKbn, SK.HojoShiyoKbn AS KashiHojoShiyoKbn,
+       D.KariHasseigaku AS OutputKariKingaku, D.KashiHasseigaku AS OutputKashiKingaku,
+       CAST(CASE WHEN KI.KazeiKbn = '0' AND ISNULL(BI.MenzeiShohizeiCalcKbn, 0) = 0 THEN 1 ELSE 0 END AS bit) AS IsMenzei
   FROM M_ZaiShiwakeDenpyo AS D
+  LEFT JOIN M_CmmKomonsakiInfo AS KI ON KI.JimushoID = D.JimushoID AND KI.NaibuID = D.NaibuID
+  LEFT JOIN M_ZaiBasicInfo AS BI ON BI.JimushoID = D.JimushoID AND BI.NaibuID = D.NaibuID
   LEFT JOIN M_ZaiKanjoKamoku AS RK ON RK.JimushoID = D.JimushoID AND RK.NaibuID = D.NaibuID AND RK.KamokuNaibuID = D.KariKamokuNaibuID
   LEFT JOIN M_ZaiHojoKamoku AS RH ON RH.JimushoID = D.JimushoID AND RH.NaibuID = D.NaibuID AND RH.KamokuNaibuID = D.KariKamokuNaibuID
                               AND RH.HojoNaibuID = D.KariHojoNaibuID

@@ -281,6 +281,94 @@ Partial Public Class CZaiRengetsuOutputMeisaiData
         
         Private columnKishuZandaka As Global.System.Data.DataColumn
         
+        Private columnKarikataHasseiGaku1 As Global.System.Data.DataColumn
+        
+        Private columnKashikataHasseiGaku1 As Global.System.Data.DataColumn
+        
+        Private columnHasseiGaku1 As Global.System.Data.DataColumn
+        
+        Private columnZandaka1 As Global.System.Data.DataColumn
+        
+        Private columnKarikataHasseiGaku2 As Global.System.Data.DataColumn
+        
+        Private columnKashikataHasseiGaku2 As Global.System.Data.DataColumn
+        
+        Private columnHasseiGaku2 As Global.System.Data.DataColumn
+        
+        Private columnZandaka2 As Global.System.Data.DataColumn
+        
+        Private columnKarikataHasseiGaku3 As Global.System.Data.DataColumn
+        
+        Private columnKashikataHasseiGaku3 As Global.System.Data.DataColumn
+        
+        Private columnHasseiGaku3 As Global.System.Data.DataColumn
+        
+        Private columnZandaka3 As Global.System.Data.DataColumn
+        
+        Private columnKarikataHasseiGaku4 As Global.System.Data.DataColumn
+        
+        Private columnKashikataHasseiGaku4 As Global.System.Data.DataColumn
+        
+        Private columnHasseiGaku4 As Global.System.Data.DataColumn
+        
+        Private columnZandaka4 As Global.System.Data.DataColumn
+        
+        Private columnKarikataHasseiGaku5 As Global.System.Data.DataColumn
+        
+        Private columnKashikataHasseiGaku5 As Global.System.Data.DataColumn
+        
+        Private columnHasseiGaku5 As Global.System.Data.DataColumn
+        
+        Private columnZandaka5 As Global.System.Data.DataColumn
+        
+        Private columnKarikataHasseiGaku6 As Global.System.Data.DataColumn
+        
+        Private columnKashikataHasseiGaku6 As Global.System.Data.DataColumn
+        
+        Private columnHasseiGaku6 As Global.System.Data.DataColumn
+        
+        Private columnZandaka6 As Global.System.Data.DataColumn
+        
+        Private columnKarikataHasseiGaku7 As Global.System.Data.DataColumn
+        
+        Private columnKashikataHasseiGaku7 As Global.System.Data.DataColumn
+        
+        Private columnHasseiGaku7 As Global.System.Data.DataColumn
+        
+        Private columnZandaka7 As Global.System.Data.DataColumn
+        
+        Private columnKarikataHasseiGaku8 As Global.System.Data.DataColumn
+        
+        Private columnKashikataHasseiGaku8 As Global.System.Data.DataColumn
+        
+        Private columnHasseiGaku8 As Global.System.Data.DataColumn
+        
+        Private columnZandaka8 As Global.System.Data.DataColumn
+        
+        Private columnKarikataHasseiGaku9 As Global.System.Data.DataColumn
+        
+        Private columnKashikataHasseiGaku9 As Global.System.Data.DataColumn
+        
+        Private columnHasseiGaku9 As Global.System.Data.DataColumn
+        
+        Private columnZandaka9 As Global.System.Data.DataColumn
+        
+        Private columnKarikataHasseiGaku10 As Global.System.Data.DataColumn
+        
+        Private columnKashikataHasseiGaku10 As Global.System.Data.DataColumn
+        
+        Private columnHasseiGaku10 As Global.System.Data.DataColumn
+        
+        Private columnZandaka10 As Global.System.Data.DataColumn
+        
+        Private columnKarikataHasseiGaku11 As Global.System.Data.DataColumn
+        
+        Private columnKashikataHasseiGaku11 As Global.System.Data.DataColumn
+        
+        Private columnHasseiGaku11 As Global.System.Data.DataColumn
+        
+        Private columnZandaka11 As Global.System.Data.DataColumn
+        
         Private columnKarikataHasseiGaku12 As Global.System.Data.DataColumn
         
         Private columnKashikataHasseiGaku12 As Global.System.Data.DataColumn
@@ -359,6 +447,358 @@ Partial Public Class CZaiRengetsuOutputMeisaiData
         Public ReadOnly Property KishuZandakaColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnKishuZandaka
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KarikataHasseiGaku1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKarikataHasseiGaku1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KashikataHasseiGaku1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKashikataHasseiGaku1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HasseiGaku1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHasseiGaku1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Zandaka1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZandaka1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KarikataHasseiGaku2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKarikataHasseiGaku2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KashikataHasseiGaku2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKashikataHasseiGaku2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HasseiGaku2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHasseiGaku2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Zandaka2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZandaka2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KarikataHasseiGaku3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKarikataHasseiGaku3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KashikataHasseiGaku3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKashikataHasseiGaku3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HasseiGaku3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHasseiGaku3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Zandaka3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZandaka3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KarikataHasseiGaku4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKarikataHasseiGaku4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KashikataHasseiGaku4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKashikataHasseiGaku4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HasseiGaku4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHasseiGaku4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Zandaka4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZandaka4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KarikataHasseiGaku5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKarikataHasseiGaku5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KashikataHasseiGaku5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKashikataHasseiGaku5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HasseiGaku5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHasseiGaku5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Zandaka5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZandaka5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KarikataHasseiGaku6Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKarikataHasseiGaku6
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KashikataHasseiGaku6Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKashikataHasseiGaku6
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HasseiGaku6Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHasseiGaku6
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Zandaka6Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZandaka6
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KarikataHasseiGaku7Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKarikataHasseiGaku7
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KashikataHasseiGaku7Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKashikataHasseiGaku7
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HasseiGaku7Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHasseiGaku7
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Zandaka7Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZandaka7
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KarikataHasseiGaku8Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKarikataHasseiGaku8
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KashikataHasseiGaku8Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKashikataHasseiGaku8
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HasseiGaku8Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHasseiGaku8
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Zandaka8Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZandaka8
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KarikataHasseiGaku9Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKarikataHasseiGaku9
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KashikataHasseiGaku9Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKashikataHasseiGaku9
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HasseiGaku9Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHasseiGaku9
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Zandaka9Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZandaka9
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KarikataHasseiGaku10Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKarikataHasseiGaku10
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KashikataHasseiGaku10Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKashikataHasseiGaku10
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HasseiGaku10Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHasseiGaku10
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Zandaka10Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZandaka10
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KarikataHasseiGaku11Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKarikataHasseiGaku11
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KashikataHasseiGaku11Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKashikataHasseiGaku11
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HasseiGaku11Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHasseiGaku11
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Zandaka11Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZandaka11
             End Get
         End Property
         
@@ -455,9 +895,9 @@ Partial Public Class CZaiRengetsuOutputMeisaiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiRengetsuOutputMeisaiRow(ByVal KamokuCode As Integer, ByVal HojoCode As String, ByVal HojoHyojiName As String, ByVal KishuZandaka As Decimal, ByVal KarikataHasseiGaku12 As Decimal, ByVal KashikataHasseiGaku12 As Decimal, ByVal HasseiGaku12 As Decimal, ByVal Zandaka12 As Decimal, ByVal KarikataRuikei As Decimal, ByVal KashikataRuikei As Decimal, ByVal HasseiRuikei As Decimal) As C_ZaiRengetsuOutputMeisaiRow
+        Public Overloads Function AddC_ZaiRengetsuOutputMeisaiRow(ByVal KamokuCode As Integer, ByVal HojoCode As String, ByVal HojoHyojiName As String, ByVal KishuZandaka As Decimal, ByVal KarikataHasseiGaku1 As Decimal, ByVal KashikataHasseiGaku1 As Decimal, ByVal HasseiGaku1 As Decimal, ByVal Zandaka1 As Decimal, ByVal KarikataHasseiGaku2 As Decimal, ByVal KashikataHasseiGaku2 As Decimal, ByVal HasseiGaku2 As Decimal, ByVal Zandaka2 As Decimal, ByVal KarikataHasseiGaku3 As Decimal, ByVal KashikataHasseiGaku3 As Decimal, ByVal HasseiGaku3 As Decimal, ByVal Zandaka3 As Decimal, ByVal KarikataHasseiGaku4 As Decimal, ByVal KashikataHasseiGaku4 As Decimal, ByVal HasseiGaku4 As Decimal, ByVal Zandaka4 As Decimal, ByVal KarikataHasseiGaku5 As Decimal, ByVal KashikataHasseiGaku5 As Decimal, ByVal HasseiGaku5 As Decimal, ByVal Zandaka5 As Decimal, ByVal KarikataHasseiGaku6 As Decimal, ByVal KashikataHasseiGaku6 As Decimal, ByVal HasseiGaku6 As Decimal, ByVal Zandaka6 As Decimal, ByVal KarikataHasseiGaku7 As Decimal, ByVal KashikataHasseiGaku7 As Decimal, ByVal HasseiGaku7 As Decimal, ByVal Zandaka7 As Decimal, ByVal KarikataHasseiGaku8 As Decimal, ByVal KashikataHasseiGaku8 As Decimal, ByVal HasseiGaku8 As Decimal, ByVal Zandaka8 As Decimal, ByVal KarikataHasseiGaku9 As Decimal, ByVal KashikataHasseiGaku9 As Decimal, ByVal HasseiGaku9 As Decimal, ByVal Zandaka9 As Decimal, ByVal KarikataHasseiGaku10 As Decimal, ByVal KashikataHasseiGaku10 As Decimal, ByVal HasseiGaku10 As Decimal, ByVal Zandaka10 As Decimal, ByVal KarikataHasseiGaku11 As Decimal, ByVal KashikataHasseiGaku11 As Decimal, ByVal HasseiGaku11 As Decimal, ByVal Zandaka11 As Decimal, ByVal KarikataHasseiGaku12 As Decimal, ByVal KashikataHasseiGaku12 As Decimal, ByVal HasseiGaku12 As Decimal, ByVal Zandaka12 As Decimal, ByVal KarikataRuikei As Decimal, ByVal KashikataRuikei As Decimal, ByVal HasseiRuikei As Decimal) As C_ZaiRengetsuOutputMeisaiRow
             Dim rowC_ZaiRengetsuOutputMeisaiRow As C_ZaiRengetsuOutputMeisaiRow = CType(Me.NewRow,C_ZaiRengetsuOutputMeisaiRow)
-            Dim columnValuesArray() As Object = New Object() {KamokuCode, HojoCode, HojoHyojiName, KishuZandaka, KarikataHasseiGaku12, KashikataHasseiGaku12, HasseiGaku12, Zandaka12, KarikataRuikei, KashikataRuikei, HasseiRuikei}
+            Dim columnValuesArray() As Object = New Object() {KamokuCode, HojoCode, HojoHyojiName, KishuZandaka, KarikataHasseiGaku1, KashikataHasseiGaku1, HasseiGaku1, Zandaka1, KarikataHasseiGaku2, KashikataHasseiGaku2, HasseiGaku2, Zandaka2, KarikataHasseiGaku3, KashikataHasseiGaku3, HasseiGaku3, Zandaka3, KarikataHasseiGaku4, KashikataHasseiGaku4, HasseiGaku4, Zandaka4, KarikataHasseiGaku5, KashikataHasseiGaku5, HasseiGaku5, Zandaka5, KarikataHasseiGaku6, KashikataHasseiGaku6, HasseiGaku6, Zandaka6, KarikataHasseiGaku7, KashikataHasseiGaku7, HasseiGaku7, Zandaka7, KarikataHasseiGaku8, KashikataHasseiGaku8, HasseiGaku8, Zandaka8, KarikataHasseiGaku9, KashikataHasseiGaku9, HasseiGaku9, Zandaka9, KarikataHasseiGaku10, KashikataHasseiGaku10, HasseiGaku10, Zandaka10, KarikataHasseiGaku11, KashikataHasseiGaku11, HasseiGaku11, Zandaka11, KarikataHasseiGaku12, KashikataHasseiGaku12, HasseiGaku12, Zandaka12, KarikataRuikei, KashikataRuikei, HasseiRuikei}
             rowC_ZaiRengetsuOutputMeisaiRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowC_ZaiRengetsuOutputMeisaiRow)
             Return rowC_ZaiRengetsuOutputMeisaiRow
@@ -484,6 +924,50 @@ Partial Public Class CZaiRengetsuOutputMeisaiData
             Me.columnHojoCode = MyBase.Columns("HojoCode")
             Me.columnHojoHyojiName = MyBase.Columns("HojoHyojiName")
             Me.columnKishuZandaka = MyBase.Columns("KishuZandaka")
+            Me.columnKarikataHasseiGaku1 = MyBase.Columns("KarikataHasseiGaku1")
+            Me.columnKashikataHasseiGaku1 = MyBase.Columns("KashikataHasseiGaku1")
+            Me.columnHasseiGaku1 = MyBase.Columns("HasseiGaku1")
+            Me.columnZandaka1 = MyBase.Columns("Zandaka1")
+            Me.columnKarikataHasseiGaku2 = MyBase.Columns("KarikataHasseiGaku2")
+            Me.columnKashikataHasseiGaku2 = MyBase.Columns("KashikataHasseiGaku2")
+            Me.columnHasseiGaku2 = MyBase.Columns("HasseiGaku2")
+            Me.columnZandaka2 = MyBase.Columns("Zandaka2")
+            Me.columnKarikataHasseiGaku3 = MyBase.Columns("KarikataHasseiGaku3")
+            Me.columnKashikataHasseiGaku3 = MyBase.Columns("KashikataHasseiGaku3")
+            Me.columnHasseiGaku3 = MyBase.Columns("HasseiGaku3")
+            Me.columnZandaka3 = MyBase.Columns("Zandaka3")
+            Me.columnKarikataHasseiGaku4 = MyBase.Columns("KarikataHasseiGaku4")
+            Me.columnKashikataHasseiGaku4 = MyBase.Columns("KashikataHasseiGaku4")
+            Me.columnHasseiGaku4 = MyBase.Columns("HasseiGaku4")
+            Me.columnZandaka4 = MyBase.Columns("Zandaka4")
+            Me.columnKarikataHasseiGaku5 = MyBase.Columns("KarikataHasseiGaku5")
+            Me.columnKashikataHasseiGaku5 = MyBase.Columns("KashikataHasseiGaku5")
+            Me.columnHasseiGaku5 = MyBase.Columns("HasseiGaku5")
+            Me.columnZandaka5 = MyBase.Columns("Zandaka5")
+            Me.columnKarikataHasseiGaku6 = MyBase.Columns("KarikataHasseiGaku6")
+            Me.columnKashikataHasseiGaku6 = MyBase.Columns("KashikataHasseiGaku6")
+            Me.columnHasseiGaku6 = MyBase.Columns("HasseiGaku6")
+            Me.columnZandaka6 = MyBase.Columns("Zandaka6")
+            Me.columnKarikataHasseiGaku7 = MyBase.Columns("KarikataHasseiGaku7")
+            Me.columnKashikataHasseiGaku7 = MyBase.Columns("KashikataHasseiGaku7")
+            Me.columnHasseiGaku7 = MyBase.Columns("HasseiGaku7")
+            Me.columnZandaka7 = MyBase.Columns("Zandaka7")
+            Me.columnKarikataHasseiGaku8 = MyBase.Columns("KarikataHasseiGaku8")
+            Me.columnKashikataHasseiGaku8 = MyBase.Columns("KashikataHasseiGaku8")
+            Me.columnHasseiGaku8 = MyBase.Columns("HasseiGaku8")
+            Me.columnZandaka8 = MyBase.Columns("Zandaka8")
+            Me.columnKarikataHasseiGaku9 = MyBase.Columns("KarikataHasseiGaku9")
+            Me.columnKashikataHasseiGaku9 = MyBase.Columns("KashikataHasseiGaku9")
+            Me.columnHasseiGaku9 = MyBase.Columns("HasseiGaku9")
+            Me.columnZandaka9 = MyBase.Columns("Zandaka9")
+            Me.columnKarikataHasseiGaku10 = MyBase.Columns("KarikataHasseiGaku10")
+            Me.columnKashikataHasseiGaku10 = MyBase.Columns("KashikataHasseiGaku10")
+            Me.columnHasseiGaku10 = MyBase.Columns("HasseiGaku10")
+            Me.columnZandaka10 = MyBase.Columns("Zandaka10")
+            Me.columnKarikataHasseiGaku11 = MyBase.Columns("KarikataHasseiGaku11")
+            Me.columnKashikataHasseiGaku11 = MyBase.Columns("KashikataHasseiGaku11")
+            Me.columnHasseiGaku11 = MyBase.Columns("HasseiGaku11")
+            Me.columnZandaka11 = MyBase.Columns("Zandaka11")
             Me.columnKarikataHasseiGaku12 = MyBase.Columns("KarikataHasseiGaku12")
             Me.columnKashikataHasseiGaku12 = MyBase.Columns("KashikataHasseiGaku12")
             Me.columnHasseiGaku12 = MyBase.Columns("HasseiGaku12")
@@ -504,6 +988,94 @@ Partial Public Class CZaiRengetsuOutputMeisaiData
             MyBase.Columns.Add(Me.columnHojoHyojiName)
             Me.columnKishuZandaka = New Global.System.Data.DataColumn("KishuZandaka", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKishuZandaka)
+            Me.columnKarikataHasseiGaku1 = New Global.System.Data.DataColumn("KarikataHasseiGaku1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKarikataHasseiGaku1)
+            Me.columnKashikataHasseiGaku1 = New Global.System.Data.DataColumn("KashikataHasseiGaku1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKashikataHasseiGaku1)
+            Me.columnHasseiGaku1 = New Global.System.Data.DataColumn("HasseiGaku1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHasseiGaku1)
+            Me.columnZandaka1 = New Global.System.Data.DataColumn("Zandaka1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZandaka1)
+            Me.columnKarikataHasseiGaku2 = New Global.System.Data.DataColumn("KarikataHasseiGaku2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKarikataHasseiGaku2)
+            Me.columnKashikataHasseiGaku2 = New Global.System.Data.DataColumn("KashikataHasseiGaku2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKashikataHasseiGaku2)
+            Me.columnHasseiGaku2 = New Global.System.Data.DataColumn("HasseiGaku2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHasseiGaku2)
+            Me.columnZandaka2 = New Global.System.Data.DataColumn("Zandaka2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZandaka2)
+            Me.columnKarikataHasseiGaku3 = New Global.System.Data.DataColumn("KarikataHasseiGaku3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKarikataHasseiGaku3)
+            Me.columnKashikataHasseiGaku3 = New Global.System.Data.DataColumn("KashikataHasseiGaku3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKashikataHasseiGaku3)
+            Me.columnHasseiGaku3 = New Global.System.Data.DataColumn("HasseiGaku3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHasseiGaku3)
+            Me.columnZandaka3 = New Global.System.Data.DataColumn("Zandaka3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZandaka3)
+            Me.columnKarikataHasseiGaku4 = New Global.System.Data.DataColumn("KarikataHasseiGaku4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKarikataHasseiGaku4)
+            Me.columnKashikataHasseiGaku4 = New Global.System.Data.DataColumn("KashikataHasseiGaku4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKashikataHasseiGaku4)
+            Me.columnHasseiGaku4 = New Global.System.Data.DataColumn("HasseiGaku4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHasseiGaku4)
+            Me.columnZandaka4 = New Global.System.Data.DataColumn("Zandaka4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZandaka4)
+            Me.columnKarikataHasseiGaku5 = New Global.System.Data.DataColumn("KarikataHasseiGaku5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKarikataHasseiGaku5)
+            Me.columnKashikataHasseiGaku5 = New Global.System.Data.DataColumn("KashikataHasseiGaku5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKashikataHasseiGaku5)
+            Me.columnHasseiGaku5 = New Global.System.Data.DataColumn("HasseiGaku5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHasseiGaku5)
+            Me.columnZandaka5 = New Global.System.Data.DataColumn("Zandaka5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZandaka5)
+            Me.columnKarikataHasseiGaku6 = New Global.System.Data.DataColumn("KarikataHasseiGaku6", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKarikataHasseiGaku6)
+            Me.columnKashikataHasseiGaku6 = New Global.System.Data.DataColumn("KashikataHasseiGaku6", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKashikataHasseiGaku6)
+            Me.columnHasseiGaku6 = New Global.System.Data.DataColumn("HasseiGaku6", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHasseiGaku6)
+            Me.columnZandaka6 = New Global.System.Data.DataColumn("Zandaka6", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZandaka6)
+            Me.columnKarikataHasseiGaku7 = New Global.System.Data.DataColumn("KarikataHasseiGaku7", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKarikataHasseiGaku7)
+            Me.columnKashikataHasseiGaku7 = New Global.System.Data.DataColumn("KashikataHasseiGaku7", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKashikataHasseiGaku7)
+            Me.columnHasseiGaku7 = New Global.System.Data.DataColumn("HasseiGaku7", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHasseiGaku7)
+            Me.columnZandaka7 = New Global.System.Data.DataColumn("Zandaka7", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZandaka7)
+            Me.columnKarikataHasseiGaku8 = New Global.System.Data.DataColumn("KarikataHasseiGaku8", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKarikataHasseiGaku8)
+            Me.columnKashikataHasseiGaku8 = New Global.System.Data.DataColumn("KashikataHasseiGaku8", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKashikataHasseiGaku8)
+            Me.columnHasseiGaku8 = New Global.System.Data.DataColumn("HasseiGaku8", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHasseiGaku8)
+            Me.columnZandaka8 = New Global.System.Data.DataColumn("Zandaka8", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZandaka8)
+            Me.columnKarikataHasseiGaku9 = New Global.System.Data.DataColumn("KarikataHasseiGaku9", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKarikataHasseiGaku9)
+            Me.columnKashikataHasseiGaku9 = New Global.System.Data.DataColumn("KashikataHasseiGaku9", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKashikataHasseiGaku9)
+            Me.columnHasseiGaku9 = New Global.System.Data.DataColumn("HasseiGaku9", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHasseiGaku9)
+            Me.columnZandaka9 = New Global.System.Data.DataColumn("Zandaka9", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZandaka9)
+            Me.columnKarikataHasseiGaku10 = New Global.System.Data.DataColumn("KarikataHasseiGaku10", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKarikataHasseiGaku10)
+            Me.columnKashikataHasseiGaku10 = New Global.System.Data.DataColumn("KashikataHasseiGaku10", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKashikataHasseiGaku10)
+            Me.columnHasseiGaku10 = New Global.System.Data.DataColumn("HasseiGaku10", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHasseiGaku10)
+            Me.columnZandaka10 = New Global.System.Data.DataColumn("Zandaka10", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZandaka10)
+            Me.columnKarikataHasseiGaku11 = New Global.System.Data.DataColumn("KarikataHasseiGaku11", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKarikataHasseiGaku11)
+            Me.columnKashikataHasseiGaku11 = New Global.System.Data.DataColumn("KashikataHasseiGaku11", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKashikataHasseiGaku11)
+            Me.columnHasseiGaku11 = New Global.System.Data.DataColumn("HasseiGaku11", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHasseiGaku11)
+            Me.columnZandaka11 = New Global.System.Data.DataColumn("Zandaka11", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZandaka11)
             Me.columnKarikataHasseiGaku12 = New Global.System.Data.DataColumn("KarikataHasseiGaku12", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKarikataHasseiGaku12)
             Me.columnKashikataHasseiGaku12 = New Global.System.Data.DataColumn("KashikataHasseiGaku12", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
@@ -756,6 +1328,1062 @@ Partial Public Class CZaiRengetsuOutputMeisaiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKarikataHasseiGaku1() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku1Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku1Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KarikataHasseiGaku1() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku1Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'KarikataHasseiGaku1' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku1Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKashikataHasseiGaku1() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku1Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku1Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KashikataHasseiGaku1() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku1Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'KashikataHasseiGaku1' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku1Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHasseiGaku1() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku1Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku1Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HasseiGaku1() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku1Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'HasseiGaku1' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku1Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZandaka1() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka1Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka1Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Zandaka1() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka1Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'Zandaka1' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka1Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKarikataHasseiGaku2() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku2Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku2Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KarikataHasseiGaku2() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku2Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'KarikataHasseiGaku2' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku2Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKashikataHasseiGaku2() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku2Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku2Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KashikataHasseiGaku2() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku2Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'KashikataHasseiGaku2' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku2Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHasseiGaku2() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku2Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku2Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HasseiGaku2() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku2Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'HasseiGaku2' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku2Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZandaka2() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka2Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka2Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Zandaka2() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka2Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'Zandaka2' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka2Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKarikataHasseiGaku3() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku3Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku3Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KarikataHasseiGaku3() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku3Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'KarikataHasseiGaku3' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku3Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKashikataHasseiGaku3() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku3Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku3Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KashikataHasseiGaku3() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku3Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'KashikataHasseiGaku3' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku3Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHasseiGaku3() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku3Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku3Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HasseiGaku3() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku3Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'HasseiGaku3' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku3Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZandaka3() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka3Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka3Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Zandaka3() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka3Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'Zandaka3' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka3Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKarikataHasseiGaku4() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku4Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku4Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KarikataHasseiGaku4() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku4Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'KarikataHasseiGaku4' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku4Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKashikataHasseiGaku4() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku4Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku4Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KashikataHasseiGaku4() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku4Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'KashikataHasseiGaku4' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku4Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHasseiGaku4() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku4Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku4Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HasseiGaku4() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku4Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'HasseiGaku4' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku4Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZandaka4() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka4Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka4Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Zandaka4() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka4Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'Zandaka4' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka4Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKarikataHasseiGaku5() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku5Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku5Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KarikataHasseiGaku5() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku5Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'KarikataHasseiGaku5' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku5Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKashikataHasseiGaku5() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku5Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku5Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KashikataHasseiGaku5() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku5Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'KashikataHasseiGaku5' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku5Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHasseiGaku5() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku5Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku5Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HasseiGaku5() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku5Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'HasseiGaku5' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku5Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZandaka5() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka5Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka5Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Zandaka5() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka5Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'Zandaka5' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka5Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKarikataHasseiGaku6() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku6Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku6Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KarikataHasseiGaku6() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku6Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'KarikataHasseiGaku6' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku6Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKashikataHasseiGaku6() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku6Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku6Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KashikataHasseiGaku6() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku6Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'KashikataHasseiGaku6' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku6Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHasseiGaku6() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku6Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku6Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HasseiGaku6() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku6Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'HasseiGaku6' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku6Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZandaka6() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka6Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka6Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Zandaka6() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka6Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'Zandaka6' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka6Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKarikataHasseiGaku7() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku7Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku7Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KarikataHasseiGaku7() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku7Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'KarikataHasseiGaku7' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku7Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKashikataHasseiGaku7() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku7Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku7Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KashikataHasseiGaku7() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku7Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'KashikataHasseiGaku7' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku7Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHasseiGaku7() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku7Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku7Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HasseiGaku7() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku7Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'HasseiGaku7' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku7Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZandaka7() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka7Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka7Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Zandaka7() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka7Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'Zandaka7' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka7Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKarikataHasseiGaku8() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku8Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku8Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KarikataHasseiGaku8() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku8Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'KarikataHasseiGaku8' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku8Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKashikataHasseiGaku8() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku8Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku8Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KashikataHasseiGaku8() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku8Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'KashikataHasseiGaku8' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku8Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHasseiGaku8() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku8Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku8Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HasseiGaku8() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku8Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'HasseiGaku8' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku8Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZandaka8() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka8Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka8Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Zandaka8() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka8Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'Zandaka8' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka8Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKarikataHasseiGaku9() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku9Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku9Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KarikataHasseiGaku9() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku9Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'KarikataHasseiGaku9' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku9Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKashikataHasseiGaku9() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku9Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku9Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KashikataHasseiGaku9() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku9Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'KashikataHasseiGaku9' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku9Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHasseiGaku9() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku9Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku9Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HasseiGaku9() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku9Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'HasseiGaku9' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku9Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZandaka9() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka9Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka9Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Zandaka9() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka9Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'Zandaka9' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka9Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKarikataHasseiGaku10() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku10Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku10Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KarikataHasseiGaku10() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku10Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'KarikataHasseiGaku10' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku10Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKashikataHasseiGaku10() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku10Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku10Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KashikataHasseiGaku10() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku10Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'KashikataHasseiGaku10' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku10Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHasseiGaku10() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku10Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku10Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HasseiGaku10() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku10Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'HasseiGaku10' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku10Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZandaka10() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka10Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka10Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Zandaka10() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka10Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'Zandaka10' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka10Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKarikataHasseiGaku11() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku11Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku11Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KarikataHasseiGaku11() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku11Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'KarikataHasseiGaku11' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku11Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NKashikataHasseiGaku11() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku11Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku11Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property KashikataHasseiGaku11() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku11Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'KashikataHasseiGaku11' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku11Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NHasseiGaku11() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku11Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku11Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property HasseiGaku11() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku11Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'HasseiGaku11' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku11Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property NZandaka11() As Object
+            Get
+                Return Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka11Column.ColumnName)
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka11Column.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property Zandaka11() As Decimal
+            Get
+                Try 
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka11Column.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiRengetsuOutputMeisai' にある列 'Zandaka11' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka11Column.ColumnName) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NKarikataHasseiGaku12() As Object
             Get
                 Return Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku12Column.ColumnName)
@@ -968,6 +2596,534 @@ Partial Public Class CZaiRengetsuOutputMeisaiData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetKishuZandakaNull()
             Me(Me.tableC_ZaiRengetsuOutputMeisai.KishuZandakaColumn.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKarikataHasseiGaku1Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku1Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKarikataHasseiGaku1Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku1Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKashikataHasseiGaku1Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku1Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKashikataHasseiGaku1Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku1Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHasseiGaku1Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku1Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHasseiGaku1Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku1Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZandaka1Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka1Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZandaka1Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka1Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKarikataHasseiGaku2Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku2Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKarikataHasseiGaku2Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku2Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKashikataHasseiGaku2Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku2Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKashikataHasseiGaku2Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku2Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHasseiGaku2Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku2Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHasseiGaku2Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku2Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZandaka2Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka2Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZandaka2Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka2Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKarikataHasseiGaku3Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku3Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKarikataHasseiGaku3Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku3Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKashikataHasseiGaku3Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku3Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKashikataHasseiGaku3Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku3Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHasseiGaku3Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku3Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHasseiGaku3Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku3Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZandaka3Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka3Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZandaka3Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka3Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKarikataHasseiGaku4Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku4Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKarikataHasseiGaku4Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku4Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKashikataHasseiGaku4Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku4Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKashikataHasseiGaku4Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku4Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHasseiGaku4Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku4Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHasseiGaku4Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku4Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZandaka4Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka4Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZandaka4Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka4Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKarikataHasseiGaku5Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku5Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKarikataHasseiGaku5Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku5Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKashikataHasseiGaku5Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku5Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKashikataHasseiGaku5Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku5Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHasseiGaku5Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku5Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHasseiGaku5Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku5Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZandaka5Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka5Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZandaka5Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka5Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKarikataHasseiGaku6Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku6Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKarikataHasseiGaku6Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku6Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKashikataHasseiGaku6Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku6Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKashikataHasseiGaku6Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku6Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHasseiGaku6Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku6Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHasseiGaku6Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku6Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZandaka6Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka6Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZandaka6Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka6Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKarikataHasseiGaku7Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku7Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKarikataHasseiGaku7Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku7Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKashikataHasseiGaku7Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku7Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKashikataHasseiGaku7Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku7Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHasseiGaku7Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku7Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHasseiGaku7Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku7Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZandaka7Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka7Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZandaka7Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka7Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKarikataHasseiGaku8Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku8Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKarikataHasseiGaku8Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku8Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKashikataHasseiGaku8Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku8Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKashikataHasseiGaku8Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku8Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHasseiGaku8Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku8Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHasseiGaku8Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku8Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZandaka8Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka8Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZandaka8Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka8Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKarikataHasseiGaku9Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku9Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKarikataHasseiGaku9Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku9Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKashikataHasseiGaku9Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku9Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKashikataHasseiGaku9Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku9Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHasseiGaku9Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku9Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHasseiGaku9Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku9Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZandaka9Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka9Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZandaka9Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka9Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKarikataHasseiGaku10Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku10Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKarikataHasseiGaku10Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku10Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKashikataHasseiGaku10Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku10Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKashikataHasseiGaku10Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku10Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHasseiGaku10Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku10Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHasseiGaku10Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku10Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZandaka10Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka10Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZandaka10Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka10Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKarikataHasseiGaku11Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku11Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKarikataHasseiGaku11Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.KarikataHasseiGaku11Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsKashikataHasseiGaku11Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku11Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetKashikataHasseiGaku11Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.KashikataHasseiGaku11Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsHasseiGaku11Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku11Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetHasseiGaku11Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.HasseiGaku11Column.ColumnName) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsZandaka11Null() As Boolean
+            Return Me.IsNull(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka11Column.ColumnName)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetZandaka11Null()
+            Me(Me.tableC_ZaiRengetsuOutputMeisai.Zandaka11Column.ColumnName) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

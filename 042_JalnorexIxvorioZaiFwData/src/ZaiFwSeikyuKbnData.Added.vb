@@ -92,6 +92,18 @@ Partial Public Class ZaiFwSeikyuKbnData
 	End Property
 
 	''' <summary>
+	''' The code as the journal screens' invoice-kbn box shows and looks it up (= Code).
+	''' </summary>
+	Public Property SeikyuCode() As String
+		Get
+			Return Me.Code.ToString()
+		End Get
+		Set(value As String)
+			Me.Code = CInt(value)
+		End Set
+	End Property
+
+	''' <summary>
 	''' The billing-kbn code under the name the shared import screen uses (= SeikyuKbn).
 	''' </summary>
 	Public Property Strike_Kbn_ID() As String

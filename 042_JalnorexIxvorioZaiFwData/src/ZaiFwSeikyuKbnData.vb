@@ -11,7 +11,6 @@ Public Class ZaiFwSeikyuKbnData
 	''' </summary>
 	Public Property Code() As Integer
 	Public Property ControlNo() As Integer
-	Public Property SeikyuCode() As String = String.Empty
 	Public Property HyojiName() As String = String.Empty
 	Public Property Name() As String = String.Empty
 

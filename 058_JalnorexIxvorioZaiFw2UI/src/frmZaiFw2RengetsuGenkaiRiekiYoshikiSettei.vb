@@ -68,7 +68,7 @@ Public Class frmZaiFw2RengetsuGenkaiRiekiYoshikiSettei
         Catch ex As Exception
             UIUtil.ShowErrorMessage("ページ遷移前処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
         End Try
-        Return True
+        Return False
     End Function
 
     Private Sub btnAffirmation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAffirmation.Click

@@ -122,6 +122,14 @@ Public Class ZaiShKentouInputDac
                     Next
                 End If
 
+                ' The client's business results the screen hands over in full (its period columns): replaced in the
+                ' same transaction.
+                If data IsNot Nothing AndAlso data.ShzKomonsakiEigyoSeisekiData IsNot Nothing AndAlso data.ShzKomonsakiEigyoSeisekiData.M_CmmKomonsakiEigyoSeiseki.Rows.Count > 0 Then
+                    Dim eigyoSeisekiDac As New CmmKomonsakiEigyoSeisekiDac
+                    eigyoSeisekiDac.DeleteInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID, cnn, trans)
+                    eigyoSeisekiDac.InsertInfo(data.ShzKomonsakiEigyoSeisekiData, cnn, trans, userContext.SubSystemVersion, userContext.User.UserID)
+                End If
+
                 ' トランザクションコミット
                 trans.Commit()
             Catch ex As Exception

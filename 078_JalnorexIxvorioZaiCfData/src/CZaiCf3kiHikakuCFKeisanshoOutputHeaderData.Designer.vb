@@ -525,7 +525,7 @@ Partial Public Class CZaiCf3kiHikakuCFKeisanshoOutputHeaderData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiCf3kiHikakuCFKeisanshoOutputHeaderRow(ByVal FromKeisanKikanGGG As String, ByVal FromKeisanKikanYY As String, ByVal FromKeisanKikanMM As String, ByVal FromKeisanKikanDD As String, ByVal ToKeisanKikanYY As String, ByVal ToKeisanKikanDD As String, ByVal FromJigyoNendo1 As String, ByVal ToJigyoNendo1 As String, ByVal FromJigyoNendo2 As String, ByVal ToJigyoNendo2 As String, ByVal FromJigyoNendo3 As String, ByVal ToJigyoNendo3 As String, ByVal KeisanKikanKbn As String, ByVal FromChushakuTsuki As Integer, ByVal ToChushakuTsuki As Integer, ByVal Tanni As String, ByVal ToKeisanKikanGGG As String, ByVal ToKeisanKikanMM As String) As C_ZaiCf3kiHikakuCFKeisanshoOutputHeaderRow
+        Public Overloads Function AddC_ZaiCf3kiHikakuCFKeisanshoOutputHeaderRow(ByVal FromKeisanKikanGGG As String, ByVal FromKeisanKikanYY As String, ByVal FromKeisanKikanMM As String, ByVal FromKeisanKikanDD As String, ByVal ToKeisanKikanYY As String, ByVal ToKeisanKikanDD As String, ByVal FromJigyoNendo1 As String, ByVal ToJigyoNendo1 As String, ByVal FromJigyoNendo2 As String, ByVal ToJigyoNendo2 As String, ByVal FromJigyoNendo3 As String, ByVal ToJigyoNendo3 As String, ByVal KeisanKikanKbn As String, ByVal FromChushakuTsuki As String, ByVal ToChushakuTsuki As String, ByVal Tanni As String, ByVal ToKeisanKikanGGG As String, ByVal ToKeisanKikanMM As String) As C_ZaiCf3kiHikakuCFKeisanshoOutputHeaderRow
             Dim rowC_ZaiCf3kiHikakuCFKeisanshoOutputHeaderRow As C_ZaiCf3kiHikakuCFKeisanshoOutputHeaderRow = CType(Me.NewRow,C_ZaiCf3kiHikakuCFKeisanshoOutputHeaderRow)
             Dim columnValuesArray() As Object = New Object() {FromKeisanKikanGGG, FromKeisanKikanYY, FromKeisanKikanMM, FromKeisanKikanDD, ToKeisanKikanYY, ToKeisanKikanDD, FromJigyoNendo1, ToJigyoNendo1, FromJigyoNendo2, ToJigyoNendo2, FromJigyoNendo3, ToJigyoNendo3, KeisanKikanKbn, FromChushakuTsuki, ToChushakuTsuki, Tanni, ToKeisanKikanGGG, ToKeisanKikanMM}
             rowC_ZaiCf3kiHikakuCFKeisanshoOutputHeaderRow.ItemArray = columnValuesArray
@@ -599,9 +599,9 @@ Partial Public Class CZaiCf3kiHikakuCFKeisanshoOutputHeaderData
             MyBase.Columns.Add(Me.columnToJigyoNendo3)
             Me.columnKeisanKikanKbn = New Global.System.Data.DataColumn("KeisanKikanKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKeisanKikanKbn)
-            Me.columnFromChushakuTsuki = New Global.System.Data.DataColumn("FromChushakuTsuki", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnFromChushakuTsuki = New Global.System.Data.DataColumn("FromChushakuTsuki", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFromChushakuTsuki)
-            Me.columnToChushakuTsuki = New Global.System.Data.DataColumn("ToChushakuTsuki", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnToChushakuTsuki = New Global.System.Data.DataColumn("ToChushakuTsuki", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnToChushakuTsuki)
             Me.columnTanni = New Global.System.Data.DataColumn("Tanni", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTanni)
@@ -1072,10 +1072,10 @@ Partial Public Class CZaiCf3kiHikakuCFKeisanshoOutputHeaderData
             End Set
         End Property
         
-        Public Property FromChushakuTsuki() As Integer
+        Public Property FromChushakuTsuki() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiCf3kiHikakuCFKeisanshoOutputHeader.FromChushakuTsukiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCf3kiHikakuCFKeisanshoOutputHeader.FromChushakuTsukiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCf3kiHikakuCFKeisanshoOutputHeader' にある列 'FromChushakuTsuki' の値は DBNull です。", e)
                 End Try
@@ -1096,10 +1096,10 @@ Partial Public Class CZaiCf3kiHikakuCFKeisanshoOutputHeaderData
             End Set
         End Property
         
-        Public Property ToChushakuTsuki() As Integer
+        Public Property ToChushakuTsuki() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiCf3kiHikakuCFKeisanshoOutputHeader.ToChushakuTsukiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCf3kiHikakuCFKeisanshoOutputHeader.ToChushakuTsukiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCf3kiHikakuCFKeisanshoOutputHeader' にある列 'ToChushakuTsuki' の値は DBNull です。", e)
                 End Try

@@ -945,7 +945,7 @@ Partial Public Class CZaiCfBunsekiHyoXlsOutputData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiCfBunsekiHyoXlsOutputDataRow(ByVal FromKeisanKikanGGG As String, ByVal FromKeisanKikanYY As String, ByVal FromKeisanKikanMM As String, ByVal FromKeisanKikanDD As String, ByVal ToKeisanKikanGGG As String, ByVal ToKeisanKikanYY As String, ByVal ToKeisanKikanMM As String, ByVal ToKeisanKikanDD As String, ByVal FromZenkiKikanGGG As String, ByVal FromZenkiKikanYY As String, ByVal FromZenkiKikanMM As String, ByVal FromZenkiKikanDD As String, ByVal ToZenkiKikanGGG As String, ByVal ToZenkiKikanYY As String, ByVal ToZenkiKikanMM As String, ByVal ToZenkiKikanDD As String, ByVal FromZenzenkiKikanGGG As String, ByVal FromZenzenkiKikanYY As String, ByVal FromZenzenkiKikanMM As String, ByVal FromZenzenkiKikanDD As String, ByVal ToZenzenkiKikanGGG As String, ByVal ToZenzenkiKikanYY As String, ByVal ToZenzenkiKikanMM As String, ByVal ToZenzenkiKikanDD As String, ByVal TokiEigyokatsudoCF As String, ByVal TokiToshikatsudoCF As String, ByVal TokiZaimukatsudoCF As String, ByVal TokiGenkinYokinZokagaku As Decimal, ByVal TokiGenkinYokinKishuZandaka As Decimal, ByVal ZenkiEigyokatsudoCF As String, ByVal ZenkiToshikatsudoCF As String, ByVal ZenkiZaimukatsudoCF As String, ByVal ZenkiGenkinYokinZokagaku As Decimal, ByVal ZenkiGenkinYokinKishuZandaka As Decimal, ByVal ZenzenkiEigyokatsudoCF As String, ByVal ZenzenkiToshikatsudoCF As String, ByVal ZenzenkiZaimukatsudoCF As String, ByVal ZenzenkiGenkinYokinZokagaku As Decimal, ByVal ZenzenkiGenkinYokinKishuZandaka As Decimal, ByVal TokiUriagedaka As Decimal, ByVal TokiJunrieki As String, ByVal TokiRyudofusaiZandaka As Decimal, ByVal TokiGenkashokyakuhi As String, ByVal TokiChokiYurishifusaiZandaka As Decimal, ByVal TokiRisokuShiharaigaku As Decimal, ByVal TokiZeikin As Decimal, ByVal ZenkiUriagedaka As Decimal, ByVal ZenkiJunrieki As String, ByVal ZenkiRyudofusaiZandaka As Decimal, ByVal ZenkiGenkashokyakuhi As String, ByVal ZenkiChokiYurishifusaiZandaka As Decimal, ByVal ZenkiRisokuShiharaigaku As Decimal, ByVal ZenkiZeikin As Decimal, ByVal ZenzenkiUriagedaka As String, ByVal ZenzenkiJunrieki As String, ByVal ZenzenkiRyudofusaiZandaka As Decimal, ByVal ZenzenkiGenkashokyakuhi As String, ByVal ZenzenkiChokiYurishifusaiZandaka As Decimal, ByVal ZenzenkiRisokuShiharaigaku As Decimal, ByVal ZenzenkiZeikin As Decimal) As C_ZaiCfBunsekiHyoXlsOutputDataRow
+        Public Overloads Function AddC_ZaiCfBunsekiHyoXlsOutputDataRow(ByVal FromKeisanKikanGGG As String, ByVal FromKeisanKikanYY As String, ByVal FromKeisanKikanMM As String, ByVal FromKeisanKikanDD As String, ByVal ToKeisanKikanGGG As String, ByVal ToKeisanKikanYY As String, ByVal ToKeisanKikanMM As String, ByVal ToKeisanKikanDD As String, ByVal FromZenkiKikanGGG As String, ByVal FromZenkiKikanYY As String, ByVal FromZenkiKikanMM As String, ByVal FromZenkiKikanDD As String, ByVal ToZenkiKikanGGG As String, ByVal ToZenkiKikanYY As String, ByVal ToZenkiKikanMM As String, ByVal ToZenkiKikanDD As String, ByVal FromZenzenkiKikanGGG As String, ByVal FromZenzenkiKikanYY As String, ByVal FromZenzenkiKikanMM As String, ByVal FromZenzenkiKikanDD As String, ByVal ToZenzenkiKikanGGG As String, ByVal ToZenzenkiKikanYY As String, ByVal ToZenzenkiKikanMM As String, ByVal ToZenzenkiKikanDD As String, ByVal TokiEigyokatsudoCF As Decimal, ByVal TokiToshikatsudoCF As Decimal, ByVal TokiZaimukatsudoCF As Decimal, ByVal TokiGenkinYokinZokagaku As Decimal, ByVal TokiGenkinYokinKishuZandaka As Decimal, ByVal ZenkiEigyokatsudoCF As Decimal, ByVal ZenkiToshikatsudoCF As Decimal, ByVal ZenkiZaimukatsudoCF As Decimal, ByVal ZenkiGenkinYokinZokagaku As Decimal, ByVal ZenkiGenkinYokinKishuZandaka As Decimal, ByVal ZenzenkiEigyokatsudoCF As Decimal, ByVal ZenzenkiToshikatsudoCF As Decimal, ByVal ZenzenkiZaimukatsudoCF As Decimal, ByVal ZenzenkiGenkinYokinZokagaku As Decimal, ByVal ZenzenkiGenkinYokinKishuZandaka As Decimal, ByVal TokiUriagedaka As Decimal, ByVal TokiJunrieki As Decimal, ByVal TokiRyudofusaiZandaka As Decimal, ByVal TokiGenkashokyakuhi As Decimal, ByVal TokiChokiYurishifusaiZandaka As Decimal, ByVal TokiRisokuShiharaigaku As Decimal, ByVal TokiZeikin As Decimal, ByVal ZenkiUriagedaka As Decimal, ByVal ZenkiJunrieki As Decimal, ByVal ZenkiRyudofusaiZandaka As Decimal, ByVal ZenkiGenkashokyakuhi As Decimal, ByVal ZenkiChokiYurishifusaiZandaka As Decimal, ByVal ZenkiRisokuShiharaigaku As Decimal, ByVal ZenkiZeikin As Decimal, ByVal ZenzenkiUriagedaka As Decimal, ByVal ZenzenkiJunrieki As Decimal, ByVal ZenzenkiRyudofusaiZandaka As Decimal, ByVal ZenzenkiGenkashokyakuhi As Decimal, ByVal ZenzenkiChokiYurishifusaiZandaka As Decimal, ByVal ZenzenkiRisokuShiharaigaku As Decimal, ByVal ZenzenkiZeikin As Decimal) As C_ZaiCfBunsekiHyoXlsOutputDataRow
             Dim rowC_ZaiCfBunsekiHyoXlsOutputDataRow As C_ZaiCfBunsekiHyoXlsOutputDataRow = CType(Me.NewRow,C_ZaiCfBunsekiHyoXlsOutputDataRow)
             Dim columnValuesArray() As Object = New Object() {FromKeisanKikanGGG, FromKeisanKikanYY, FromKeisanKikanMM, FromKeisanKikanDD, ToKeisanKikanGGG, ToKeisanKikanYY, ToKeisanKikanMM, ToKeisanKikanDD, FromZenkiKikanGGG, FromZenkiKikanYY, FromZenkiKikanMM, FromZenkiKikanDD, ToZenkiKikanGGG, ToZenkiKikanYY, ToZenkiKikanMM, ToZenkiKikanDD, FromZenzenkiKikanGGG, FromZenzenkiKikanYY, FromZenzenkiKikanMM, FromZenzenkiKikanDD, ToZenzenkiKikanGGG, ToZenzenkiKikanYY, ToZenzenkiKikanMM, ToZenzenkiKikanDD, TokiEigyokatsudoCF, TokiToshikatsudoCF, TokiZaimukatsudoCF, TokiGenkinYokinZokagaku, TokiGenkinYokinKishuZandaka, ZenkiEigyokatsudoCF, ZenkiToshikatsudoCF, ZenkiZaimukatsudoCF, ZenkiGenkinYokinZokagaku, ZenkiGenkinYokinKishuZandaka, ZenzenkiEigyokatsudoCF, ZenzenkiToshikatsudoCF, ZenzenkiZaimukatsudoCF, ZenzenkiGenkinYokinZokagaku, ZenzenkiGenkinYokinKishuZandaka, TokiUriagedaka, TokiJunrieki, TokiRyudofusaiZandaka, TokiGenkashokyakuhi, TokiChokiYurishifusaiZandaka, TokiRisokuShiharaigaku, TokiZeikin, ZenkiUriagedaka, ZenkiJunrieki, ZenkiRyudofusaiZandaka, ZenkiGenkashokyakuhi, ZenkiChokiYurishifusaiZandaka, ZenkiRisokuShiharaigaku, ZenkiZeikin, ZenzenkiUriagedaka, ZenzenkiJunrieki, ZenzenkiRyudofusaiZandaka, ZenzenkiGenkashokyakuhi, ZenzenkiChokiYurishifusaiZandaka, ZenzenkiRisokuShiharaigaku, ZenzenkiZeikin}
             rowC_ZaiCfBunsekiHyoXlsOutputDataRow.ItemArray = columnValuesArray
@@ -1083,31 +1083,31 @@ Partial Public Class CZaiCfBunsekiHyoXlsOutputData
             MyBase.Columns.Add(Me.columnToZenzenkiKikanMM)
             Me.columnToZenzenkiKikanDD = New Global.System.Data.DataColumn("ToZenzenkiKikanDD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnToZenzenkiKikanDD)
-            Me.columnTokiEigyokatsudoCF = New Global.System.Data.DataColumn("TokiEigyokatsudoCF", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTokiEigyokatsudoCF = New Global.System.Data.DataColumn("TokiEigyokatsudoCF", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTokiEigyokatsudoCF)
-            Me.columnTokiToshikatsudoCF = New Global.System.Data.DataColumn("TokiToshikatsudoCF", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTokiToshikatsudoCF = New Global.System.Data.DataColumn("TokiToshikatsudoCF", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTokiToshikatsudoCF)
-            Me.columnTokiZaimukatsudoCF = New Global.System.Data.DataColumn("TokiZaimukatsudoCF", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTokiZaimukatsudoCF = New Global.System.Data.DataColumn("TokiZaimukatsudoCF", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTokiZaimukatsudoCF)
             Me.columnTokiGenkinYokinZokagaku = New Global.System.Data.DataColumn("TokiGenkinYokinZokagaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTokiGenkinYokinZokagaku)
             Me.columnTokiGenkinYokinKishuZandaka = New Global.System.Data.DataColumn("TokiGenkinYokinKishuZandaka", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTokiGenkinYokinKishuZandaka)
-            Me.columnZenkiEigyokatsudoCF = New Global.System.Data.DataColumn("ZenkiEigyokatsudoCF", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnZenkiEigyokatsudoCF = New Global.System.Data.DataColumn("ZenkiEigyokatsudoCF", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenkiEigyokatsudoCF)
-            Me.columnZenkiToshikatsudoCF = New Global.System.Data.DataColumn("ZenkiToshikatsudoCF", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnZenkiToshikatsudoCF = New Global.System.Data.DataColumn("ZenkiToshikatsudoCF", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenkiToshikatsudoCF)
-            Me.columnZenkiZaimukatsudoCF = New Global.System.Data.DataColumn("ZenkiZaimukatsudoCF", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnZenkiZaimukatsudoCF = New Global.System.Data.DataColumn("ZenkiZaimukatsudoCF", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenkiZaimukatsudoCF)
             Me.columnZenkiGenkinYokinZokagaku = New Global.System.Data.DataColumn("ZenkiGenkinYokinZokagaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenkiGenkinYokinZokagaku)
             Me.columnZenkiGenkinYokinKishuZandaka = New Global.System.Data.DataColumn("ZenkiGenkinYokinKishuZandaka", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenkiGenkinYokinKishuZandaka)
-            Me.columnZenzenkiEigyokatsudoCF = New Global.System.Data.DataColumn("ZenzenkiEigyokatsudoCF", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnZenzenkiEigyokatsudoCF = New Global.System.Data.DataColumn("ZenzenkiEigyokatsudoCF", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenzenkiEigyokatsudoCF)
-            Me.columnZenzenkiToshikatsudoCF = New Global.System.Data.DataColumn("ZenzenkiToshikatsudoCF", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnZenzenkiToshikatsudoCF = New Global.System.Data.DataColumn("ZenzenkiToshikatsudoCF", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenzenkiToshikatsudoCF)
-            Me.columnZenzenkiZaimukatsudoCF = New Global.System.Data.DataColumn("ZenzenkiZaimukatsudoCF", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnZenzenkiZaimukatsudoCF = New Global.System.Data.DataColumn("ZenzenkiZaimukatsudoCF", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenzenkiZaimukatsudoCF)
             Me.columnZenzenkiGenkinYokinZokagaku = New Global.System.Data.DataColumn("ZenzenkiGenkinYokinZokagaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenzenkiGenkinYokinZokagaku)
@@ -1115,11 +1115,11 @@ Partial Public Class CZaiCfBunsekiHyoXlsOutputData
             MyBase.Columns.Add(Me.columnZenzenkiGenkinYokinKishuZandaka)
             Me.columnTokiUriagedaka = New Global.System.Data.DataColumn("TokiUriagedaka", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTokiUriagedaka)
-            Me.columnTokiJunrieki = New Global.System.Data.DataColumn("TokiJunrieki", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTokiJunrieki = New Global.System.Data.DataColumn("TokiJunrieki", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTokiJunrieki)
             Me.columnTokiRyudofusaiZandaka = New Global.System.Data.DataColumn("TokiRyudofusaiZandaka", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTokiRyudofusaiZandaka)
-            Me.columnTokiGenkashokyakuhi = New Global.System.Data.DataColumn("TokiGenkashokyakuhi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTokiGenkashokyakuhi = New Global.System.Data.DataColumn("TokiGenkashokyakuhi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTokiGenkashokyakuhi)
             Me.columnTokiChokiYurishifusaiZandaka = New Global.System.Data.DataColumn("TokiChokiYurishifusaiZandaka", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTokiChokiYurishifusaiZandaka)
@@ -1129,11 +1129,11 @@ Partial Public Class CZaiCfBunsekiHyoXlsOutputData
             MyBase.Columns.Add(Me.columnTokiZeikin)
             Me.columnZenkiUriagedaka = New Global.System.Data.DataColumn("ZenkiUriagedaka", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenkiUriagedaka)
-            Me.columnZenkiJunrieki = New Global.System.Data.DataColumn("ZenkiJunrieki", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnZenkiJunrieki = New Global.System.Data.DataColumn("ZenkiJunrieki", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenkiJunrieki)
             Me.columnZenkiRyudofusaiZandaka = New Global.System.Data.DataColumn("ZenkiRyudofusaiZandaka", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenkiRyudofusaiZandaka)
-            Me.columnZenkiGenkashokyakuhi = New Global.System.Data.DataColumn("ZenkiGenkashokyakuhi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnZenkiGenkashokyakuhi = New Global.System.Data.DataColumn("ZenkiGenkashokyakuhi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenkiGenkashokyakuhi)
             Me.columnZenkiChokiYurishifusaiZandaka = New Global.System.Data.DataColumn("ZenkiChokiYurishifusaiZandaka", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenkiChokiYurishifusaiZandaka)
@@ -1141,13 +1141,13 @@ Partial Public Class CZaiCfBunsekiHyoXlsOutputData
             MyBase.Columns.Add(Me.columnZenkiRisokuShiharaigaku)
             Me.columnZenkiZeikin = New Global.System.Data.DataColumn("ZenkiZeikin", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenkiZeikin)
-            Me.columnZenzenkiUriagedaka = New Global.System.Data.DataColumn("ZenzenkiUriagedaka", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnZenzenkiUriagedaka = New Global.System.Data.DataColumn("ZenzenkiUriagedaka", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenzenkiUriagedaka)
-            Me.columnZenzenkiJunrieki = New Global.System.Data.DataColumn("ZenzenkiJunrieki", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnZenzenkiJunrieki = New Global.System.Data.DataColumn("ZenzenkiJunrieki", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenzenkiJunrieki)
             Me.columnZenzenkiRyudofusaiZandaka = New Global.System.Data.DataColumn("ZenzenkiRyudofusaiZandaka", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenzenkiRyudofusaiZandaka)
-            Me.columnZenzenkiGenkashokyakuhi = New Global.System.Data.DataColumn("ZenzenkiGenkashokyakuhi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnZenzenkiGenkashokyakuhi = New Global.System.Data.DataColumn("ZenzenkiGenkashokyakuhi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenzenkiGenkashokyakuhi)
             Me.columnZenzenkiChokiYurishifusaiZandaka = New Global.System.Data.DataColumn("ZenzenkiChokiYurishifusaiZandaka", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenzenkiChokiYurishifusaiZandaka)
@@ -1882,10 +1882,10 @@ Partial Public Class CZaiCfBunsekiHyoXlsOutputData
             End Set
         End Property
         
-        Public Property TokiEigyokatsudoCF() As String
+        Public Property TokiEigyokatsudoCF() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.TokiEigyokatsudoCFColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.TokiEigyokatsudoCFColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCfBunsekiHyoXlsOutputData' にある列 'TokiEigyokatsudoCF' の値は DBNull です。", e)
                 End Try
@@ -1906,10 +1906,10 @@ Partial Public Class CZaiCfBunsekiHyoXlsOutputData
             End Set
         End Property
         
-        Public Property TokiToshikatsudoCF() As String
+        Public Property TokiToshikatsudoCF() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.TokiToshikatsudoCFColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.TokiToshikatsudoCFColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCfBunsekiHyoXlsOutputData' にある列 'TokiToshikatsudoCF' の値は DBNull です。", e)
                 End Try
@@ -1930,10 +1930,10 @@ Partial Public Class CZaiCfBunsekiHyoXlsOutputData
             End Set
         End Property
         
-        Public Property TokiZaimukatsudoCF() As String
+        Public Property TokiZaimukatsudoCF() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.TokiZaimukatsudoCFColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.TokiZaimukatsudoCFColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCfBunsekiHyoXlsOutputData' にある列 'TokiZaimukatsudoCF' の値は DBNull です。", e)
                 End Try
@@ -2002,10 +2002,10 @@ Partial Public Class CZaiCfBunsekiHyoXlsOutputData
             End Set
         End Property
         
-        Public Property ZenkiEigyokatsudoCF() As String
+        Public Property ZenkiEigyokatsudoCF() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.ZenkiEigyokatsudoCFColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.ZenkiEigyokatsudoCFColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCfBunsekiHyoXlsOutputData' にある列 'ZenkiEigyokatsudoCF' の値は DBNull です。", e)
                 End Try
@@ -2026,10 +2026,10 @@ Partial Public Class CZaiCfBunsekiHyoXlsOutputData
             End Set
         End Property
         
-        Public Property ZenkiToshikatsudoCF() As String
+        Public Property ZenkiToshikatsudoCF() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.ZenkiToshikatsudoCFColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.ZenkiToshikatsudoCFColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCfBunsekiHyoXlsOutputData' にある列 'ZenkiToshikatsudoCF' の値は DBNull です。", e)
                 End Try
@@ -2050,10 +2050,10 @@ Partial Public Class CZaiCfBunsekiHyoXlsOutputData
             End Set
         End Property
         
-        Public Property ZenkiZaimukatsudoCF() As String
+        Public Property ZenkiZaimukatsudoCF() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.ZenkiZaimukatsudoCFColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.ZenkiZaimukatsudoCFColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCfBunsekiHyoXlsOutputData' にある列 'ZenkiZaimukatsudoCF' の値は DBNull です。", e)
                 End Try
@@ -2122,10 +2122,10 @@ Partial Public Class CZaiCfBunsekiHyoXlsOutputData
             End Set
         End Property
         
-        Public Property ZenzenkiEigyokatsudoCF() As String
+        Public Property ZenzenkiEigyokatsudoCF() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.ZenzenkiEigyokatsudoCFColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.ZenzenkiEigyokatsudoCFColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCfBunsekiHyoXlsOutputData' にある列 'ZenzenkiEigyokatsudoCF' の値は DBNull です。", e)
                 End Try
@@ -2146,10 +2146,10 @@ Partial Public Class CZaiCfBunsekiHyoXlsOutputData
             End Set
         End Property
         
-        Public Property ZenzenkiToshikatsudoCF() As String
+        Public Property ZenzenkiToshikatsudoCF() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.ZenzenkiToshikatsudoCFColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.ZenzenkiToshikatsudoCFColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCfBunsekiHyoXlsOutputData' にある列 'ZenzenkiToshikatsudoCF' の値は DBNull です。", e)
                 End Try
@@ -2170,10 +2170,10 @@ Partial Public Class CZaiCfBunsekiHyoXlsOutputData
             End Set
         End Property
         
-        Public Property ZenzenkiZaimukatsudoCF() As String
+        Public Property ZenzenkiZaimukatsudoCF() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.ZenzenkiZaimukatsudoCFColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.ZenzenkiZaimukatsudoCFColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCfBunsekiHyoXlsOutputData' にある列 'ZenzenkiZaimukatsudoCF' の値は DBNull です。", e)
                 End Try
@@ -2266,10 +2266,10 @@ Partial Public Class CZaiCfBunsekiHyoXlsOutputData
             End Set
         End Property
         
-        Public Property TokiJunrieki() As String
+        Public Property TokiJunrieki() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.TokiJunriekiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.TokiJunriekiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCfBunsekiHyoXlsOutputData' にある列 'TokiJunrieki' の値は DBNull です。", e)
                 End Try
@@ -2314,10 +2314,10 @@ Partial Public Class CZaiCfBunsekiHyoXlsOutputData
             End Set
         End Property
         
-        Public Property TokiGenkashokyakuhi() As String
+        Public Property TokiGenkashokyakuhi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.TokiGenkashokyakuhiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.TokiGenkashokyakuhiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCfBunsekiHyoXlsOutputData' にある列 'TokiGenkashokyakuhi' の値は DBNull です。", e)
                 End Try
@@ -2434,10 +2434,10 @@ Partial Public Class CZaiCfBunsekiHyoXlsOutputData
             End Set
         End Property
         
-        Public Property ZenkiJunrieki() As String
+        Public Property ZenkiJunrieki() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.ZenkiJunriekiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.ZenkiJunriekiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCfBunsekiHyoXlsOutputData' にある列 'ZenkiJunrieki' の値は DBNull です。", e)
                 End Try
@@ -2482,10 +2482,10 @@ Partial Public Class CZaiCfBunsekiHyoXlsOutputData
             End Set
         End Property
         
-        Public Property ZenkiGenkashokyakuhi() As String
+        Public Property ZenkiGenkashokyakuhi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.ZenkiGenkashokyakuhiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.ZenkiGenkashokyakuhiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCfBunsekiHyoXlsOutputData' にある列 'ZenkiGenkashokyakuhi' の値は DBNull です。", e)
                 End Try
@@ -2578,10 +2578,10 @@ Partial Public Class CZaiCfBunsekiHyoXlsOutputData
             End Set
         End Property
         
-        Public Property ZenzenkiUriagedaka() As String
+        Public Property ZenzenkiUriagedaka() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.ZenzenkiUriagedakaColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.ZenzenkiUriagedakaColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCfBunsekiHyoXlsOutputData' にある列 'ZenzenkiUriagedaka' の値は DBNull です。", e)
                 End Try
@@ -2602,10 +2602,10 @@ Partial Public Class CZaiCfBunsekiHyoXlsOutputData
             End Set
         End Property
         
-        Public Property ZenzenkiJunrieki() As String
+        Public Property ZenzenkiJunrieki() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.ZenzenkiJunriekiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.ZenzenkiJunriekiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCfBunsekiHyoXlsOutputData' にある列 'ZenzenkiJunrieki' の値は DBNull です。", e)
                 End Try
@@ -2650,10 +2650,10 @@ Partial Public Class CZaiCfBunsekiHyoXlsOutputData
             End Set
         End Property
         
-        Public Property ZenzenkiGenkashokyakuhi() As String
+        Public Property ZenzenkiGenkashokyakuhi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.ZenzenkiGenkashokyakuhiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiCfBunsekiHyoXlsOutputData.ZenzenkiGenkashokyakuhiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiCfBunsekiHyoXlsOutputData' にある列 'ZenzenkiGenkashokyakuhi' の値は DBNull です。", e)
                 End Try

@@ -28,8 +28,8 @@ Partial Public Class frmZaiSwZaimu2InputBase
     Private Sub SetKashiDefultShohizeiKbn(ByVal updateKbn As CodeUpdateKbn)
         Dim defaultData As ZaiFw2ShiwakeShohizeiKbnDefaultSetteiOutputData = CallShohizeiKbnDefault(ShohizeiKbnDefaultMode.KariKashi)
 
-        ' The result is a bit mask. The credit defaults are applied only while the
-        ' kashiShohizeiKbnError bit is clear.
+        ' The result is a bit mask. The credit defaults are applied on an account change or while
+        ' the kashiShohizeiKbnError bit is set, as on the debit side.
         Dim KzeiKbnErrCheck As Integer = CallKazeiKbnErrCheckLogic(True)
 
         ' ガイドから行を取得
@@ -38,7 +38,7 @@ Partial Public Class frmZaiSwZaimu2InputBase
         selectKanjoKamokuRow = uclKashiKamokuCode.GetSelectRow
         selectHojoKamokuRow = uclKashiHojoCode.GetSelectRow
 
-        If updateKbn <> CodeUpdateKbn.Kamoku AndAlso (KzeiKbnErrCheck And kashiShohizeiKbnError) = 0 Then
+        If updateKbn = CodeUpdateKbn.Kamoku OrElse (KzeiKbnErrCheck And kashiShohizeiKbnError) <> 0 Then
             ' On a sub-account change the defaults overwrite the credit fields only if either row
             ' is missing, the sub account has no KazeiKbn and a SeikyuKbn other than "2", or the
             ' account has KazeiKbn 99 and the sub account has its own KazeiKbn. Otherwise the
@@ -59,7 +59,7 @@ Partial Public Class frmZaiSwZaimu2InputBase
             ' The back colour is refreshed even when the values above were kept.
             SetSeikyuKbnBackColor(uclKashiSeikyuKbn, "")
         Else
-            ' Reached on an account change or when the credit error bit is set. Only the SeikyuKbn
+            ' Reached on any other change with the credit error bit clear. Only the SeikyuKbn
             ' is reset, and only for a sub-account change whose sub account has a SeikyuKbn other
             ' than "2".
             If updateKbn = CodeUpdateKbn.Hojo AndAlso Not selectKanjoKamokuRow Is Nothing AndAlso Not selectHojoKamokuRow Is Nothing AndAlso Not selectHojoKamokuRow.IsSeikyuKbnNull AndAlso selectHojoKamokuRow.SeikyuKbn <> "2" Then

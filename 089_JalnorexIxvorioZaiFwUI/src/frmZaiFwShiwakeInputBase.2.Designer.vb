@@ -38,6 +38,7 @@ Partial Class frmZaiFwShiwakeInputBase
         Me.epdKashiSeikyuKbn = New System.Windows.Forms.ErrorProvider(Me.components)
         Me.FintechImageList = New ZaiFwFintechImageList(Me.components)
         Me.epdImage = New System.Windows.Forms.ErrorProvider(Me.components)
+        Me.Calculator1 = New GrapeCity.Win.Input.Calculator()
         Me.pnlDummy.SuspendLayout()
         Me.JalnorexPanel1.SuspendLayout()
         Me.pnlImage.SuspendLayout()
@@ -398,6 +399,11 @@ Partial Class frmZaiFwShiwakeInputBase
         Me.epdImage.BlinkStyle = System.Windows.Forms.ErrorBlinkStyle.NeverBlink
         Me.epdImage.ContainerControl = Me
         '
+        'Calculator1
+        '
+        Me.Calculator1.Name = "Calculator1"
+        Me.Calculator1.Visible = False
+        '
         'frmZaiFwShiwakeInputBase
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 12)
@@ -411,6 +417,7 @@ Partial Class frmZaiFwShiwakeInputBase
         Me.Controls.Add(Me.pnlDummy)
         Me.Controls.Add(Me.btnAlt_Z)
         Me.Controls.Add(Me.btnAlt_S)
+        Me.Controls.Add(Me.Calculator1)
         Me.Name = "frmZaiFwShiwakeInputBase"
         Me.Text = "frmZaiShiwakeInputBase"
         Me.pnlDummy.ResumeLayout(False)

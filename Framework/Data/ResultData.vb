@@ -5,6 +5,7 @@ Namespace Jalnorex.Ixvorio.Framework.Data
     ''' </summary>
     <Serializable()>
     Public Class ResultData
+        Implements IDisposable
 
         ''' <summary>処理結果コード（0:正常、それ以外はロジックごとのエラーコード）</summary>
         Public Property Code As Integer
@@ -15,7 +16,7 @@ Namespace Jalnorex.Ixvorio.Framework.Data
         End Function
 
         ''' <summary>保持しているデータを解放する</summary>
-        Public Overridable Sub Dispose()
+        Public Overridable Sub Dispose() Implements IDisposable.Dispose
         End Sub
 
     End Class

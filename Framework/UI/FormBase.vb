@@ -138,6 +138,16 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Me.Close()
         End Sub
 
+        ''' <summary>
+        ''' 画面を閉じるときの検証。Mono の Form は閉じるとき(WM_CLOSE)ここですべての子コントロールを検証します。
+        ''' .NET Framework の Form と同じく、モードレスの画面はフォーカスのあるコントロールだけを検証し、
+        ''' モーダルの画面は検証しません(Load の中で閉じる画面は、まだ入力していない欄の検証で止まりません)
+        ''' </summary>
+        Public Overrides Function ValidateChildren() As Boolean
+            If Me.Modal Then Return True
+            Return Me.Validate(True)
+        End Function
+
         ''' <summary>FormController から画面が開かれた後に呼ばれます</summary>
         Public Overridable Sub FormOpend()
         End Sub

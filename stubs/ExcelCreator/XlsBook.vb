@@ -42,10 +42,26 @@ Namespace ExcelCreator
         Public ReadOnly Merges As New List(Of XlsRange)()
         Public ReadOnly RowHeights As New Dictionary(Of Integer, Double)()
         Public ReadOnly ColWidths As New Dictionary(Of Integer, Double)()
+        ''' <summary>Cells named on this sheet (a template's defined names), by name.</summary>
+        Public ReadOnly Names As New Dictionary(Of String, XlsRange)(StringComparer.Ordinal)
 
         Public Sub New(ByVal name As String)
             Me.Name = name
         End Sub
+
+        ''' <summary>
+        ''' The cell of a name. A name the sheet doesn't define yet (no template holds it here) gets a row of
+        ''' its own below the cells in use: the name in column A, its cell in column B.
+        ''' </summary>
+        Public Function NameRange(ByVal name As String) As XlsRange
+            Dim r As XlsRange = Nothing
+            If Names.TryGetValue(name, r) Then Return r
+            Dim row As Integer = If(Cells.Count = 0, 0, Cells.Keys.Max(Function(k) RowOf(k)) + 1)
+            GetOrAdd(row, 0).Value = name
+            r = New XlsRange(row, 1, row, 1)
+            Names(name) = r
+            Return r
+        End Function
 
         Public Shared Function Key(ByVal row As Integer, ByVal col As Integer) As Long
             Return CLng(row) * 100000L + col
@@ -178,6 +194,11 @@ Namespace ExcelCreator
             If c1 < 0 OrElse c2 < 0 Then c1 = 0 : c2 = 255
             ' A whole column or row is limited to the cells in use, by Cells() below.
             Return New XlsRange(r1, c1, r2, c2)
+        End Function
+
+        ''' <summary>Whether the address is a cell reference (else it is a name).</summary>
+        Public Shared Function IsReference(ByVal address As String) As Boolean
+            Return address.Replace("$", "").Trim().Split(":"c).All(Function(p) System.Text.RegularExpressions.Regex.IsMatch(p, "^([A-Za-z]{1,3}[0-9]*|[0-9]+)$"))
         End Function
 
         ''' <summary>{row, col}; -1 where the part is missing.</summary>

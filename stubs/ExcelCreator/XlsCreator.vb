@@ -91,9 +91,9 @@ Namespace ExcelCreator
             End Get
         End Property
 
-        ''' <summary>A cell or range by address: "B3", "A1:C2", a column "L", a row "5".</summary>
+        ''' <summary>A cell or range by address: "B3", "A1:C2", a column "L", a row "5", or a cell name of the sheet.</summary>
         Public Function Cell(ByVal address As String) As XlsCell
-            Return New XlsCell(Sheet, XlsRange.Parse(address))
+            Return New XlsCell(Sheet, If(XlsRange.IsReference(address), XlsRange.Parse(address), Sheet.NameRange(address)))
         End Function
 
         ''' <summary>A cell by position (column, row), both 0 based.</summary>

@@ -52,7 +52,17 @@ Namespace ExcelCreator
                     rels.AppendFormat("<Relationship Id=""rId{0}"" Type=""http://schemas.openxmlformats.org/officeDocument/2006/relationships/worksheet"" Target=""worksheets/sheet{0}.xml""/>", i)
                     Put(zip, "xl/worksheets/sheet" & i & ".xml", sheetTexts(i - 1))
                 Next
-                wb.Append("</sheets></workbook>")
+                wb.Append("</sheets>")
+                If book.Sheets.Exists(Function(sh) sh.Names.Count > 0) Then
+                    wb.Append("<definedNames>")
+                    For i As Integer = 0 To book.Sheets.Count - 1
+                        For Each kv As KeyValuePair(Of String, XlsRange) In book.Sheets(i).Names
+                            wb.AppendFormat("<definedName name=""{0}"" localSheetId=""{1}"">'{2}'!${3}${4}</definedName>", Esc(kv.Key), i, Esc(book.Sheets(i).Name.Replace("'", "''")), XlsRange.ColName(kv.Value.Col1), kv.Value.Row1 + 1)
+                        Next
+                    Next
+                    wb.Append("</definedNames>")
+                End If
+                wb.Append("</workbook>")
                 rels.AppendFormat("<Relationship Id=""rId{0}"" Type=""http://schemas.openxmlformats.org/officeDocument/2006/relationships/styles"" Target=""styles.xml""/></Relationships>", book.Sheets.Count + 1)
                 Put(zip, "xl/workbook.xml", wb.ToString())
                 Put(zip, "xl/_rels/workbook.xml.rels", rels.ToString())

@@ -3,6 +3,7 @@
 using System;
 using System.Collections.Generic;
 using System.Linq;
+using System.Text.RegularExpressions;
 using System.Threading;
 using Microsoft.Data.Sqlite;
 using SQLitePCL;
@@ -262,10 +263,26 @@ namespace SqlServerStandIn
         {
             bool dml = curCmd != TokenWriter.CmdSelect && curCmd != 0;
             if (fmtOnly && dml) { w.Done(done, more, 0, 0); return; }
-            var r = Run(SqlRewrite.Translate(st, tableVars), dml);
-            if (r.Names != null) SendRows(r, w);
+            string sql = SqlRewrite.Translate(st, tableVars);
+            var r = Run(sql, dml);
+            if (r.Names != null) { NullCastTypes(r, sql); SendRows(r, w); }
             long count = dml ? r.Changes : r.Rows.Count;
             w.Done(done, more | (curCmd == 0 ? 0 : TokenWriter.DoneCount), curCmd, count);
+        }
+
+        /// <summary>
+        /// A result column with no declared type that holds only NULLs takes the type of the CAST(NULL AS type) the select names
+        /// it by, as in T-SQL (otherwise it would be typed from its values: int).
+        /// </summary>
+        static void NullCastTypes(Result r, string sql)
+        {
+            for (int i = 0; i < r.Names.Length; i++)
+            {
+                if (r.Decls[i] != null || r.Rows.Any(row => row[i] != null)) continue;
+                var m = Regex.Match(sql, @"tsql_convert\s*\(\s*'([^']*)'\s*,\s*NULL\s*\)(?:\s*AS\s+\w+\s*\))?\s*AS\s+[""\[]?"
+                                  + Regex.Escape(r.Names[i]) + @"[""\]]?(?!\w)", RegexOptions.IgnoreCase);
+                if (m.Success) r.Decls[i] = m.Groups[1].Value;
+            }
         }
 
         void SendRows(Result r, TokenWriter w)

@@ -829,9 +829,12 @@ namespace SqlServerStandIn
                 if ((t[i - 1].Is("SET") || t[i - 1].K == K.Comma) && t[i].IsName && t[i + 1].K == K.Dot && t[i + 3].IsOp("=")) t.RemoveRange(i, 2);
             int from = FindTop(t, set + 1, "FROM");
             if (from < 0) return t;
+            int where = FindTop(t, from + 1, "WHERE");
+            // FROM naming the target table alone is the target itself: UPDATE x SET ... [WHERE ...]
+            if ((where < 0 ? t.Count : where) == from + 2 && t[from + 1].T.Equals(target.T, StringComparison.OrdinalIgnoreCase))
+            { t.RemoveRange(from, 2); return t; }
             var real = AliasTable(t, from, target);
             if (real == null) return t;
-            int where = FindTop(t, from + 1, "WHERE");
             var o = new List<Tok> { W("UPDATE"), real, W("AS"), new Tok(K.Ident, "__target") };
             o.AddRange(t.Skip(set).Take((where < 0 ? t.Count : where) - set));
             o.AddRange(new[] { W("WHERE"), new Tok(K.Ident, "__target"), new Tok(K.Dot, "."), W("rowid"), new Tok(K.Op, "="), target, new Tok(K.Dot, "."), W("rowid") });

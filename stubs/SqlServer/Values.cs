@@ -152,7 +152,7 @@ namespace SqlServerStandIn
     {
         public static readonly CultureInfo Inv = CultureInfo.InvariantCulture;
         public static readonly Encoding Ansi = Encoding.GetEncoding(932);
-        static readonly Regex DateTimeLike = new Regex(@"^\d{4}-\d{2}-\d{2} \d{2}:\d{2}:\d{2}(\.\d{1,7})?$", RegexOptions.Compiled);
+        internal static readonly Regex DateTimeLike = new Regex(@"^\d{4}-\d{2}-\d{2} \d{2}:\d{2}:\d{2}(\.\d{1,7})?$", RegexOptions.Compiled);
         internal static readonly string[] DateFormats =
         {
             "yyyy-MM-dd HH:mm:ss.FFFFFFF", "yyyy-MM-dd HH:mm:ss", "yyyy-MM-dd HH:mm", "yyyy-MM-dd", "yyyy-MM-ddTHH:mm:ss.FFFFFFF",
@@ -413,11 +413,20 @@ namespace SqlServerStandIn
             c.CreateFunction("tsql_datediff", (string part, object a, object b) => N(a) == null || N(b) == null ? DBNull.Value : (object)DateDiff(part, Values.ToDateTime(a), Values.ToDateTime(b)), true);
         }
 
-        /// <summary>T-SQL '+': strings concatenate; a number with a number-like string adds; NULL yields NULL.</summary>
+        static readonly Regex TimeOfDay = new Regex(@"^\s*\d{1,2}:\d{2}(:\d{2})?\s*$");
+
+        /// <summary>T-SQL '+': strings concatenate, but a datetime plus a time of day adds the time; a number with a number-like
+        /// string adds; NULL yields NULL.</summary>
         static object Add(object a, object b)
         {
             if (a == null || b == null) return null;
-            if (a is string sa && b is string sb) return sa + sb;
+            if (a is string sa && b is string sb)
+            {
+                // a datetime (held as its text) plus a time of day: T-SQL converts the string to a datetime and adds it
+                if (Values.DateTimeLike.IsMatch(sa) && TimeOfDay.IsMatch(sb) && TimeSpan.TryParse(sb.Trim(), Values.Inv, out var t))
+                    return Values.DateTimeText(Values.ToDateTime(sa) + t);
+                return sa + sb;
+            }
             if (a is byte[] || b is byte[]) return S(a) + S(b);
             if (a is string || b is string)
             {

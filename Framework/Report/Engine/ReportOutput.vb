@@ -30,13 +30,14 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
                 If info.UserContext Is Nothing Then
                     info.UserContext = userContext
                 End If
-                Dim edit As Object = CreateEdit(info.ClassName)
+                Dim editName As String = EditClassName(info.ClassName, kind)
+                Dim edit As Object = CreateEdit(editName)
                 If String.IsNullOrEmpty(document.Name) Then
                     document.Name = info.ClassName
                 End If
                 For copy As Integer = 1 To Math.Max(1, info.Busu)
                     If TypeOf edit Is AREditBase Then
-                        Dim rpt As AREditBase = DirectCast(If(copy = 1, edit, CreateEdit(info.ClassName)), AREditBase)
+                        Dim rpt As AREditBase = DirectCast(If(copy = 1, edit, CreateEdit(editName)), AREditBase)
                         rpt.UserContext = info.UserContext
                         rpt.OutputInfo = info
                         rpt.RunReport()
@@ -93,6 +94,27 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
         ''' 編集クラスを名前から作る
         ''' </summary>
         Friend Shared Function CreateEdit(ByVal className As String) As Object
+            Dim t As Type = LoadEditType(className)
+            If t Is Nothing Then
+                Throw New TypeLoadException("帳票編集クラスが見つかりません: " & className)
+            End If
+            Return Activator.CreateInstance(t)
+        End Function
+
+        ''' <summary>
+        ''' 出力する編集クラスの名前。Excel 出力では、Excel 用の編集クラス(名前 + "_exl")があればそれを使う
+        ''' </summary>
+        Private Shared Function EditClassName(ByVal className As String, ByVal kind As OutputSyurui) As String
+            If kind = OutputSyurui.ExcelF AndAlso Not className.EndsWith("_exl", StringComparison.Ordinal) AndAlso LoadEditType(className & "_exl") IsNot Nothing Then
+                Return className & "_exl"
+            End If
+            Return className
+        End Function
+
+        ''' <summary>
+        ''' 編集クラスの型（読み込み済みのアセンブリになければ実行フォルダの Zai.*.Report.dll を読み込んで探す）
+        ''' </summary>
+        Private Shared Function LoadEditType(ByVal className As String) As Type
             Dim t As Type = FindEditType(className)
             If t Is Nothing Then
                 Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
@@ -104,10 +126,7 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
                 Next
                 t = FindEditType(className)
             End If
-            If t Is Nothing Then
-                Throw New TypeLoadException("帳票編集クラスが見つかりません: " & className)
-            End If
-            Return Activator.CreateInstance(t)
+            Return t
         End Function
 
         Private Shared Function FindEditType(ByVal className As String) As Type

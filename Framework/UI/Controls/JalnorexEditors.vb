@@ -415,10 +415,13 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Public Event ValueChanged As EventHandler
 
         Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
+            ' デザイナーの初期化中(BeginInit～EndInit)に設定された選択は通知しません(画面のデータはまだありません)
+            If m_Initializing Then Return
             MyBase.OnSelectedIndexChanged(e)
             RaiseEvent ValueChanged(Me, e)
         End Sub
 
+        Private m_Initializing As Boolean
         Private m_DropDown As New GrapeCity.Win.Input.DropDown()
 
         ''' <summary>ドロップダウンボタンの設定(Enabled が False なら一覧を開きません)</summary>
@@ -432,10 +435,12 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             End Set
         End Property
 
-        ''' <summary>デザイナーの初期化の開始・終了(することはありません)</summary>
+        ''' <summary>デザイナーの初期化の開始・終了(その間の選択の変更は通知しません)</summary>
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            m_Initializing = True
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            m_Initializing = False
         End Sub
 
         Public Event KeyExit(ByVal sender As Object, ByVal e As KeyExitEventArgs)

@@ -127,6 +127,12 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                 AddHandler m_GuideForm.DgdGuide.KeyDown, AddressOf Guide_KeyDown
                 AddHandler m_GuideForm.GuideViewChanged, Sub(s, e) RefreshGuide()
                 AddHandler m_GuideForm.FormClosed, Sub(s, e) m_GuideForm = Nothing
+                AddHandler m_GuideForm.DgdGuide.EnteredCell, Sub(s, e) m_RowTaken = True
+            End If
+            If m_FollowedTarget IsNot TargetControl Then
+                If m_FollowedTarget IsNot Nothing Then RemoveHandler m_FollowedTarget.TextChanged, AddressOf Target_TextChanged
+                m_FollowedTarget = TargetControl
+                If m_FollowedTarget IsNot Nothing Then AddHandler m_FollowedTarget.TextChanged, AddressOf Target_TextChanged
             End If
             m_GuideForm.Text = GuideTitle
             m_GuideForm.Font = Me.Font
@@ -136,6 +142,45 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             m_GuideForm.SetGuidePosition()
             Dim anchor As Control = If(TargetControl, CType(TargetMRowSheet, Control))
             If Not m_GuideForm.Visible Then m_GuideForm.Show(If(anchor IsNot Nothing, anchor.FindForm(), Nothing))
+            FollowTarget()
+        End Sub
+
+        ''' <summary>入力欄(TargetControl)の文字に合う一覧の行か、利用者が一覧で選んだ行があるか</summary>
+        Private m_RowTaken As Boolean
+        ''' <summary>FollowTarget が一覧の現在行を置いた行</summary>
+        Private m_PlacedRow As Integer
+        Private m_FollowedTarget As Control
+
+        Private Sub Target_TextChanged(sender As Object, e As EventArgs)
+            FollowTarget()
+        End Sub
+
+        ''' <summary>
+        ''' 入力欄の文字で前方一致する最初の行へ一覧の現在行を移します(isPrefixSearch)。
+        ''' 合う行がない、または入力欄が空のときは、取る行はありません
+        ''' </summary>
+        Private Sub FollowTarget()
+            Dim sheet As JalnorexSheetEx = DgdGuide
+            If sheet Is Nothing OrElse TargetControl Is Nothing OrElse Not isPrefixSearch Then Return
+            Dim text As String = TargetControl.Text
+            m_RowTaken = False
+            If text <> "" AndAlso GuideView.Table IsNot Nothing AndAlso DataIndexTargetCode >= 0 AndAlso DataIndexTargetCode < GuideView.Table.Columns.Count Then
+                ' 現在行が合えばそのまま(一覧で選んだ行のコードが入力欄に入ったとき)
+                Dim current As Integer = sheet.ActivePosition.Row
+                If current >= 0 AndAlso current < GuideView.Count AndAlso Convert.ToString(GuideView(current)(DataIndexTargetCode)).StartsWith(text, StringComparison.Ordinal) Then
+                    m_RowTaken = True
+                    m_PlacedRow = current
+                    Return
+                End If
+                For r As Integer = 0 To GuideView.Count - 1
+                    If Convert.ToString(GuideView(r)(DataIndexTargetCode)).StartsWith(text, StringComparison.Ordinal) Then
+                        sheet.ActivePosition = New Position(sheet.ActivePosition.Column, r)
+                        m_RowTaken = True
+                        Exit For
+                    End If
+                Next
+            End If
+            m_PlacedRow = sheet.ActivePosition.Row
         End Sub
 
         ''' <summary>GuideView の内容で一覧を作り直します</summary>
@@ -209,13 +254,15 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
         ''' <summary>
         ''' ガイドを閉じます。表示中で一覧に現在行があれば、その行だけを持つデータを返します(なければ Nothing)。
+        ''' 入力欄に付く前方一致のガイドでは、その行が入力欄の文字に合う行か、一覧で選ばれた行のときだけです。
         ''' </summary>
         Public Function DeleteGuide() As DataSet
             Dim result As DataSet = Nothing
             Dim sheet As JalnorexSheetEx = DgdGuide
             If sheet IsNot Nothing AndAlso m_GuideForm.Visible Then
                 Dim r As Integer = sheet.ActivePosition.Row
-                If r >= 0 AndAlso r < GuideView.Count Then
+                Dim follows As Boolean = TargetControl IsNot Nothing AndAlso isPrefixSearch
+                If r >= 0 AndAlso r < GuideView.Count AndAlso (Not follows OrElse m_RowTaken OrElse r <> m_PlacedRow) Then
                     Dim table As DataTable = GuideView.Table.Clone()
                     table.ImportRow(GuideView(r).Row)
                     result = New DataSet()
@@ -238,6 +285,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Dim r As Integer = sheet.ActivePosition.Row + If(isDown, page, -page)
             r = Math.Max(0, Math.Min(sheet.MaxRows - 1, r))
             sheet.ActivePosition = New Position(sheet.ActivePosition.Column, r)
+            m_RowTaken = True
         End Sub
 
         ''' <summary>行の絞り込み(RowFilter)に使う文字列の ' を重ねます(Like 用ならワイルドカードも囲みます)</summary>

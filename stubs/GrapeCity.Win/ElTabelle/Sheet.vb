@@ -597,6 +597,10 @@ Namespace GrapeCity.Win.ElTabelle
             For Each c As DataGridViewCell In View.SelectedCells
                 result.Add(New Point(c.ColumnIndex, c.RowIndex))
             Next
+            ' With no other cell selected, the active cell is the selection
+            If result.Count = 0 AndAlso View.CurrentCell IsNot Nothing Then
+                result.Add(New Point(View.CurrentCell.ColumnIndex, View.CurrentCell.RowIndex))
+            End If
             Return result
         End Function
 

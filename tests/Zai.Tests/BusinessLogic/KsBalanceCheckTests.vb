@@ -20,9 +20,9 @@ Namespace BusinessLogic
             context.Komonsaki.ShimebiMonth = 3
             context.Komonsaki.ShimebiDay = 31
             Dim logic As New ZaiKsYosoShikibetsuBusinessLogic(context)
-            ' The seed has no element master; the two totals the check reads are given here.
+            ' The seed holds the assets total (element 71) but no liabilities-and-net-assets total; that one is given here.
             Dim master = logic.YosoSikibetsuDs.M_ZaiYosoShikibetsu
-            For Each pair As String() In New String()() {New String() {"Shisan", "T5"}, New String() {"Fusaijunsisan", "T6"}}
+            For Each pair As String() In New String()() {New String() {"Fusaijunsisan", "T6"}}
                 Dim row As DataRow = master.NewRow()
                 row("JimushoID") = "0001"
                 row("YosoShikibetsuID") = pair(0)
@@ -35,7 +35,7 @@ Namespace BusinessLogic
 
         Private Shared Function Totals(ByVal shisan As Decimal, ByVal fusaiJunshisan As Decimal) As CZaiKessanshoZandakaData
             Dim ds As New CZaiKessanshoZandakaData()
-            For Each pair As Object() In New Object()() {New Object() {"T5", shisan}, New Object() {"T6", fusaiJunshisan}}
+            For Each pair As Object() In New Object()() {New Object() {"71", shisan}, New Object() {"T6", fusaiJunshisan}}
                 Dim row As DataRow = ds.C_ZaiKessanshoZandaka.NewRow()
                 row("JimushoID") = "0001"
                 row("NaibuID") = 1

@@ -17,13 +17,14 @@ Public Class MenuJobTests
     ''' <summary>Menu jobs whose screen doesn't open yet ("MenuID: reason"). This list only shrinks.</summary>
     Private Shared ReadOnly KnownGaps As String() = {
         "mnuBmRengetsuOutput: frmZaiBmRengetsuOutput.vb is left out of 060 (its GyoshuType Shuppan/ShahakuJuki codes stand nowhere in the code), so only the print base's Designer runs",
-        "mnuCfKamokuInput: its Load shows an error box: NullReferenceException in the heading/detail kind combo's change handler (after Load the tree stand-in holds no selected node, and the handlers read SelectedNodes(0)); not mended yet",
         "mnuCmmMachineSetting: its M_ZaiMenuControl row names neither FormID nor MethodName: the menu-job list gives no screen, no part holds one and frmZaiFwMenu has no handler, so ButtonClick finds no method (NullReferenceException)",
         "mnuFtBankFileDataImport: frmZaiFtBankFileDataImport opens only as its shell: its .vb (Load and work) is left out of 068 (CommonDataToShiwakeData stands in no piece); the never set-up journal list control (058) ends in a stack overflow in its Enter handler under Mono",
         "mnuFtBillOneFileImport: frmZaiFtSharedImport opens only as its shell: its Load and work (.3-.7, .10-.12) are left out of 068 (SmartDataToShiwakeData stands in no piece), so the never set-up journal list control (058) shows error boxes in its cell events",
         "mnuFtFinancialSelect: [ZaiErr_FintechNoLicense]: the bank-contract check refuses the client, as its code means (stays in force; the seed grants none)",
         "mnuFtFreeFormat: box インターネットに接続できませんでした: ZaiFwFintechUILogic.GetFreeFormat calls an address written in the code (no setting names it), so it is not pointed at this machine",
         "mnuFtMappingAccountInput: [ZaiErr_FintechNoLicense]: the bank-contract check refuses the client, as its code means (stays in force; the seed grants none)",
+        "mnuFtMappingBankFileInput: [ZaiErr_FintechNoLicense]: the bank-contract check refuses the client, as its code means (stays in force; the seed grants none)",
+        "mnuFtMappingBankFileInput2: [ZaiErr_FintechNoLicense]: the bank-contract check refuses the client, as its code means (stays in force; the seed grants none)",
         "mnuFtMappingBankInput: [ZaiErr_FintechNoLicense]: the bank-contract check refuses the client, as its code means (stays in force; the seed grants none)",
         "mnuFtReceiptDataImport: frmZaiFtReceiptDataImport is left out of 068: its analysis hand-over SetAnalysisResult and a dozen other members stand in no piece",
         "mnuFtRiyoJisseki: a web page, not a screen: the settings point it at the local stand-in, then YurikagoUtil.ShowWeb hands the address to the system browser, which this machine lacks (""Cannot find the specified file"")",

@@ -30,7 +30,8 @@ Public Class PrintShijiOrderReportTests
                              frm.ReportStartCalling(list)
                          End Using
                      End Sub)
-        Dim text As String = File.ReadAllText(Directory.GetFiles(dir).Except(before).Single())
+        ' Only this report's new file: other test runs on the machine print into the same directory.
+        Dim text As String = File.ReadAllText(Directory.GetFiles(dir, "ZaiSwNikkeiHyoOutputEdit-*").Except(before).Single())
 
         Dim days = Regex.Matches(text, " TeishutsuHi: (\d+)\r?$", RegexOptions.Multiline).Cast(Of Match)().Select(Function(m) m.Groups(1).Value).ToArray()
         Assert.Equal(New String() {"13", "11"}, days)

@@ -22,7 +22,8 @@ Friend Module ReportPdfText
                              frm.ReportStartCallingAuto(info)
                          End Using
                      End Sub)
-        Return File.ReadAllText(Directory.GetFiles(dir).Except(before).Single())
+        ' Only this report's new file: other test runs on the machine print into the same directory.
+        Return File.ReadAllText(Directory.GetFiles(dir, className & "-*").Except(before).Single())
     End Function
 
 End Module

@@ -12,6 +12,7 @@ Public Class M1FtContractRuleTests
     <InlineData("mnuFtMappingAccountInput")>
     <InlineData("mnuFtMappingBankInput")>
     <InlineData("mnuFtFinancialSelect")>
+    <InlineData("mnuFtMappingBankFileInput")>
     Public Sub BankScreenRefusesAClientWithoutABankContract(ByVal menuID As String)
         Dim ui As MenuJobTests.MenuThread = UiThread.Common
         Dim result As String

@@ -69,6 +69,38 @@ Namespace UI
             End Try
         End Sub
 
+        ''' <summary>
+        ''' The job as its user runs it: the menu button opens the screen, its conditions dialog answered with January and
+        ''' OK, the screen lists the two vouchers that repeat each other as one group.
+        ''' </summary>
+        <Fact>
+        Public Sub TheDialogsMonthListsTheRepeatingVouchers()
+            Voucher(9813)
+            Voucher(9814)
+            Dim listed As New List(Of Integer)
+            Dim job As New BMenuJob(Function(f)
+                                        If f.GetType().Name <> "frmZaiSwShiwakeOverlapCheckShiji" Then Return False
+                                        DirectCast(f.Controls.Find("uclMonth", True).Single(), Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor).Value = 1
+                                        DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
+                                        Return True
+                                    End Function)
+            Try
+                job.Run("mnuSwShiwakeOverlapCheck", Sub(screen)
+                                                        Assert.Equal("frmZaiSwShiwakeOverlapCheck", screen?.GetType().Name)
+                                                        Dim lists = DirectCast(screen.GetType().GetProperty("OverlapDataList", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(screen), IEnumerable)
+                                                        For Each list As Jalnorex.Ixvorio.Zai.Fw2.Data.CZaiShiwakeSearchKekkaInfoData In lists
+                                                            Dim serials = list.C_ZaiShiwakeSearchKekkaInfo.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("SerialNumber"))).ToList()
+                                                            If serials.Contains(9813) Then listed = serials
+                                                        Next
+                                                    End Sub)
+            Finally
+                Call New ZaiShiwakeDenpyoDac().DeleteInfo("0001", 1, 9813)
+                Call New ZaiShiwakeDenpyoDac().DeleteInfo("0001", 1, 9814)
+            End Try
+            Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+            Assert.Contains(9814, listed)
+        End Sub
+
     End Class
 
 End Namespace

@@ -104,6 +104,13 @@ Public Class U1GuideAndSettingPageTests
                                                  Dim lastPage As TreePageBase2 = Nothing
                                                  While host.CurrentPage IsNot Nothing AndAlso host.CurrentPage.Name <> pageName AndAlso host.CurrentPage IsNot lastPage
                                                      lastPage = host.CurrentPage
+                                                     ' This page is left only with one of its two statements to print (the seeded style
+                                                     ' prints neither): the user picks the sales statement, as its message asks.
+                                                     If lastPage.Name = "frmZaiFw2RengetsuSonnekihyoYoshikiSettei" Then
+                                                         DirectCast(lastPage.Controls.Find("optKbRengetsuSonnekiEigyoOutput0", True).Single(), RadioButton).Checked = True
+                                                     End If
+                                                     ' A box an earlier page showed when it came up is that page's case, not this one's
+                                                     mark()
                                                      host.MoveNext()
                                                      Application.DoEvents()
                                                  End While
@@ -130,22 +137,7 @@ Public Class U1GuideAndSettingPageTests
         "frmZaiFw2GokiTaihiTaishakuYoshikiSettei: 予約印刷時の決算仕訳にエラーデータがあります: the seeded M_ZaiOutputStyle row leaves the style columns NULL and no code shows a new client's values",
         "frmZaiFw2GokiTaihiSonnekiYoshikiSettei: 予約印刷時の決算仕訳にエラーデータがあります: the seeded M_ZaiOutputStyle row leaves the style columns NULL and no code shows a new client's values",
         "frmZaiFw2SankiHikakuSonnekiYoshikiSettei: 予約印刷時の決算仕訳にエラーデータがあります: the seeded M_ZaiOutputStyle row leaves the style columns NULL and no code shows a new client's values",
-        "frmZaiFw2EigyoNaiyoShirabeYoshikiSettei: IndexOutOfRange in its SetLabel: the seed has no M_ZaiKbnNameInfo KbnNameID 59 rows (業種区分 names; asked of D2)",
-        "frmZaiFw2KeieiNaiyoShirabeYoshikiSettei: reached through frmZaiFw2EigyoNaiyoShirabeYoshikiSettei, which stops (no M_ZaiKbnNameInfo KbnNameID 59 rows)",
-        "frmZaiFw2ShikinguriJikokinyu1YoshikiSettei: reached through frmZaiFw2EigyoNaiyoShirabeYoshikiSettei, which stops (no M_ZaiKbnNameInfo KbnNameID 59 rows)",
-        "frmZaiFw2ShikinguriJikokinyu2YoshikiSettei: reached through frmZaiFw2EigyoNaiyoShirabeYoshikiSettei, which stops (no M_ZaiKbnNameInfo KbnNameID 59 rows)",
-        "frmZaiFw2RengetsuGenkaiRiekiYoshikiSettei: reached through frmZaiFw2EigyoNaiyoShirabeYoshikiSettei, which stops (no M_ZaiKbnNameInfo KbnNameID 59 rows)",
-        "frmZaiFw2GokiHikakuGenkaiRiekiYoshikiSettei: reached through frmZaiFw2EigyoNaiyoShirabeYoshikiSettei, which stops (no M_ZaiKbnNameInfo KbnNameID 59 rows)",
-        "frmZaiFw2YoyakuGokiBSPLYoshikiSettei: reached through frmZaiFw2EigyoNaiyoShirabeYoshikiSettei, which stops (no M_ZaiKbnNameInfo KbnNameID 59 rows)",
-        "frmZaiFw2RengetsuSonnekihyoYoshikiSettei: reached through frmZaiFw2EigyoNaiyoShirabeYoshikiSettei, which stops (no M_ZaiKbnNameInfo KbnNameID 59 rows)",
-        "frmZaiFw2HikakuSonnekiBunkitenSettei: reached through frmZaiFw2EigyoNaiyoShirabeYoshikiSettei, which stops (no M_ZaiKbnNameInfo KbnNameID 59 rows)",
-        "frmZaiFw2GyosekiSuiiSettei: reached through frmZaiFw2EigyoNaiyoShirabeYoshikiSettei, which stops (no M_ZaiKbnNameInfo KbnNameID 59 rows)",
-        "frmZaiFw2BsPlKoseiSettei: reached through frmZaiFw2EigyoNaiyoShirabeYoshikiSettei, which stops (no M_ZaiKbnNameInfo KbnNameID 59 rows)",
-        "frmZaiFw2SankiHikakuBsKoseiSettei: reached through frmZaiFw2EigyoNaiyoShirabeYoshikiSettei, which stops (no M_ZaiKbnNameInfo KbnNameID 59 rows)",
-        "frmZaiFw2SankiHikakuPlKoseiSettei: reached through frmZaiFw2EigyoNaiyoShirabeYoshikiSettei, which stops (no M_ZaiKbnNameInfo KbnNameID 59 rows)",
-        "frmZaiFw2ZChartSettei: reached through frmZaiFw2EigyoNaiyoShirabeYoshikiSettei, which stops (no M_ZaiKbnNameInfo KbnNameID 59 rows)",
-        "frmZaiFw2SankiTsukibetsuSettei: reached through frmZaiFw2EigyoNaiyoShirabeYoshikiSettei, which stops (no M_ZaiKbnNameInfo KbnNameID 59 rows)",
-        "frmZaiFw2GokiUriageRiekiKankeiSettei: reached through frmZaiFw2EigyoNaiyoShirabeYoshikiSettei, which stops (no M_ZaiKbnNameInfo KbnNameID 59 rows)"
+        "frmZaiFw2BsPlKoseiSettei: 予約印刷時の金額単位にエラーデータがあります: the seeded M_ZaiOutputStyle row leaves the style columns NULL and no code shows a new client's values"
     }
 
     <Fact>
@@ -286,6 +278,25 @@ Public Class U1GuideAndSettingPageTests
         UiThread.Run(Sub()
                          failure = WithKamokuBox(Sub(box)
                                                      box.Text = "0131"
+                                                     Raise(box.Controls.Find("txtKamokuCode", True)(0), "OnLeave", EventArgs.Empty)
+                                                     left = box.Text
+                                                 End Sub)
+                     End Sub)
+        Assert.True(failure Is Nothing, failure)
+        Assert.Equal("131", left)
+    End Sub
+
+    ''' <summary>A code typed into the box while its guide is open stays when the box is left (the guide's
+    ''' row follows the typed code; it used to hand back its first row, 111, for any code).</summary>
+    <Fact>
+    Public Sub ATypedCodeStaysWhenTheBoxIsLeftWithItsGuideOpen()
+        Dim left As String = Nothing
+        Dim failure As String = Nothing
+        UiThread.Run(Sub()
+                         failure = WithKamokuBox(Sub(box)
+                                                     box.DisplayGuide()
+                                                     Application.DoEvents()
+                                                     box.Text = "131"            ' seeded 普通預金, not the guide's first row
                                                      Raise(box.Controls.Find("txtKamokuCode", True)(0), "OnLeave", EventArgs.Empty)
                                                      left = box.Text
                                                  End Sub)

@@ -1,0 +1,115 @@
+﻿Imports Jalnorex.Ixvorio.Zai.Fw.Data
+Imports Jalnorex.Ixvorio.Zai.Fw.DataAccess
+Imports Jalnorex.Ixvorio.Zai.Fw2.Data
+Imports Jalnorex.Ixvorio.Zai.Hj.Data
+
+''' <summary>
+''' The sub-account outputs of 056 Hj UI for one account's sub-account. Each test writes an account with a
+''' sub-account, its counter account and a voucher of 54,321 on the 5th day of the period's second month
+''' through the program's DACs (keys 9371-9373) and removes them at the end.
+''' </summary>
+<Collection("Database")>
+Public Class CHjSubAccountTests
+
+    Private Const Urikake As Integer = 9371
+    Private Const Uriage As Integer = 9372
+    Private Const Tokuisaki As Integer = 9373
+
+    ''' <summary>Writes the two accounts, the sub-account and the voucher, runs the body, removes them.</summary>
+    Private Shared Sub WithSubAccountVoucher(ByVal body As Action(Of Jalnorex.Ixvorio.Framework.Data.UserContextData))
+        Dim context = Program.CreateMenu().UserContext
+        Dim jimushoID As String = context.JimushoID
+        Dim naibuID As Integer = context.Komonsaki.NaibuID
+        Dim kamoku As New ZaiKanjoKamokuData()
+        For Each k As Object() In New Object()() {New Object() {Urikake, "0", 1}, New Object() {Uriage, "1", 0}}
+            Dim row As DataRow = kamoku.M_ZaiKanjoKamoku.NewRow()
+            For Each name As String In New String() {"KubunHenkoKbn", "TotalGyoKbn", "TotalLevelKbn", "BumonShiyoKbn", "ProjectShiyoKbn", "KazeiKbn", "GokeiTenkiKbn",
+                                                     "SpaceHojoShiyoKbn", "HojoNameTenkiKbn", "HojoMeisaiOutputKbn", "ShuyoChangeKbn"}
+                row(name) = 0
+            Next
+            row("HojoShiyoKbn") = k(2)
+            row("JimushoID") = jimushoID
+            row("NaibuID") = naibuID
+            row("KamokuNaibuID") = k(0)
+            row("ShiyoKbn") = "1"
+            row("KamokuCode") = k(0)
+            row("KamokuCodeChar") = CStr(k(0))
+            row("KamokuName") = "補助" & CStr(k(0))
+            row("HyojiName") = "補助" & CStr(k(0))
+            row("YosoKbn") = "0"
+            row("KariKashiKbn") = k(1)
+            row("BSPLKbn") = "0"
+            row("TotalHyoKbn") = "0"
+            row("TotalSeifuKbn") = "0"
+            row("ShukeisakiNaibuID") = 9399
+            kamoku.M_ZaiKanjoKamoku.Rows.Add(row)
+        Next
+        Dim hojo As New ZaiHojoKamokuData()
+        Dim hr As DataRow = hojo.M_ZaiHojoKamoku.NewRow()
+        hr("JimushoID") = jimushoID
+        hr("NaibuID") = naibuID
+        hr("KamokuNaibuID") = Urikake
+        hr("HojoNaibuID") = Tokuisaki
+        hr("HojoCode") = "1"
+        hr("HojoName") = "補助得意先"
+        hr("HyojiName") = "補助得意先"
+        hr("KazeiKbn") = 0
+        hr("DeleteKbn") = False
+        hojo.M_ZaiHojoKamoku.Rows.Add(hr)
+        Dim shiwake As New ZaiShiwakeDenpyoData()
+        Dim s As DataRow = shiwake.M_ZaiShiwakeDenpyo.NewRow()
+        s("JimushoID") = jimushoID
+        s("NaibuID") = naibuID
+        s("SerialNumber") = 9371
+        s("DenpyoNumber") = 9371
+        s("DeleteKbn") = False
+        s("KessanKbn") = "0"
+        s("DenpyoDate") = context.Komonsaki.FromJigyoNendo.AddMonths(1).AddDays(4)
+        s("KariKamokuNaibuID") = Urikake
+        s("KariHojoNaibuID") = Tokuisaki
+        s("KashiKamokuNaibuID") = Uriage
+        s("KashiHojoNaibuID") = 0
+        s("Kingaku") = 54321D
+        shiwake.M_ZaiShiwakeDenpyo.Rows.Add(s)
+        Assert.Equal(2, New ZaiKanjoKamokuDac().InsertInfo(kamoku))
+        Try
+            Assert.Equal(1, New ZaiHojoKamokuDac().InsertInfo(hojo))
+            Assert.Equal(1, New ZaiShiwakeDenpyoDac().InsertInfo(shiwake))
+            body(context)
+        Finally
+            Call New ZaiShiwakeDenpyoDac().DeleteInfo(jimushoID, naibuID, 9371)
+            Call New ZaiHojoKamokuDac().DeleteInfo(jimushoID, naibuID, Urikake, Tokuisaki)
+            Call New ZaiKanjoKamokuDac().DeleteInfo(jimushoID, naibuID, Urikake)
+            Call New ZaiKanjoKamokuDac().DeleteInfo(jimushoID, naibuID, Uriage)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' mnuHjRengetsuOutput (type 発生, every sub-account of the account, in yen): the sub-account's line
+    ''' carries the voucher as the second month's debit. Its two report edits stand in no part, so the
+    ''' test reads the data.
+    ''' </summary>
+    <Fact>
+    Public Sub RengetsuCarriesTheSubAccountsMonthAmount()
+        WithSubAccountVoucher(Sub(context)
+                                  Dim input As New ZaiHjRengetsuInputData()
+                                  input.OutTsuki = 12
+                                  input.KessanShiwake = 0
+                                  input.OutType = 1
+                                  input.OutTanni = 0
+                                  input.OutKamokuCode = Urikake
+                                  input.OutKamokuName = ""
+                                  input.OutZeroKamoku = 0
+                                  input.OutHojoKbn = 1
+                                  input.OutHojoCodeFrom = ""
+                                  input.OutHojoCodeTo = ""
+                                  input.ShiteiKamokuCodeDs = New CZaiShiteiKamokuCodeData()
+                                  Dim result = New Jalnorex.Ixvorio.Zai.Hj.UI.ServiceGateway.ZaiHjRengetsuOutputCreateLogicGW().CreateReportData(context, input)
+                                  Assert.True(result.OutputDataFlg)
+                                  Dim line As DataRow = result.NenkanShukeiMeisaiDs.C_ZaiRengetsuOutputMeisai.Rows.Cast(Of DataRow)().Single(Function(r) CStr(r("HojoCode")) = "1")
+                                  Assert.Equal("補助得意先", CStr(line("HojoHyojiName")))
+                                  Assert.Equal(54321D, CDec(line("KarikataHasseiGaku2")))
+                              End Sub)
+    End Sub
+
+End Class

@@ -1,0 +1,162 @@
+Imports System.Reflection
+Imports System.Threading
+Imports Jalnorex.Ixvorio.Framework.UI
+Imports Jalnorex.Ixvorio.Zai.Fw.UI
+
+''' <summary>
+''' Runs a menu job as its user does, on the shared UI thread: starts the menu, presses the job's button
+''' (frmZaiFwMenu.ButtonClick with its MenuID), answers each modal dialog or message box the job shows through
+''' the given answer (a message box it leaves is answered Yes, or OK), hands the opened screen to the work (a press
+''' that opens none is noted in Errors), then closes screen and menu (and so their locks).
+''' </summary>
+Friend Class BMenuJob
+
+    ''' <summary>Exceptions the program reported (thread exceptions and traced errors).</summary>
+    Public ReadOnly Errors As New List(Of String)()
+    ''' <summary>Texts of the message boxes shown, in order.</summary>
+    Public ReadOnly Messages As New List(Of String)()
+
+    Private ReadOnly answer As Func(Of Form, Boolean)
+    Private ReadOnly answered As New Dictionary(Of Form, Date)()
+
+    ''' <param name="answer">Answers a modal form (dialog or message box); False leaves a box to the default answer.</param>
+    Public Sub New(answer As Func(Of Form, Boolean))
+        Me.answer = answer
+    End Sub
+
+    ''' <summary>Presses the MenuID's button; the work gets the screen it opened (Nothing if none stayed open).</summary>
+    ''' <param name="started">Runs once the menu has started, before the button is pressed.</param>
+    Public Sub Run(menuID As String, work As Action(Of Form), Optional started As Action = Nothing)
+        Dim listener As New Recorder(Errors)
+        UiThread.Run(Sub()
+                         Dim onError As ThreadExceptionEventHandler = Sub(s, e) Errors.Add(e.Exception.ToString())
+                         AddHandler Application.ThreadException, onError
+                         Trace.Listeners.Add(listener)
+                         ' The shared thread closes, unanswered, every modal form its timer sees; Mono fires timers
+                         ' straight from the queue, ahead of any Idle handler, so it is held while the job's answers run.
+                         Dim closer As System.Windows.Forms.Timer = SharedCloser()
+                         If closer IsNot Nothing Then closer.Enabled = False
+                         Dim timer As New System.Windows.Forms.Timer() With {.Interval = 1}
+                         AddHandler timer.Tick, AddressOf AnswerAll
+                         AddHandler Application.Idle, AddressOf AnswerAll
+                         timer.Start()
+                         Dim menu As frmZaiFwMenu = Program.CreateMenu()
+                         Dim opened As Form = Nothing
+                         Try
+                             menu.Show()
+                             Application.DoEvents()
+                             If started IsNot Nothing Then started()
+                             Dim before As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
+                             menu.ButtonClick(New ZaiFwMenuButton() With {.MenuID = menuID}, EventArgs.Empty)
+                             Application.DoEvents()
+                             opened = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) Not before.Contains(f) AndAlso Not f.IsDisposed AndAlso f.Visible)
+                             If opened Is Nothing Then
+                                 Errors.Add(menuID & " opened no screen; messages: " & String.Join(" | ", Messages))
+                             Else
+                                 work(opened)
+                             End If
+                         Finally
+                             If opened IsNot Nothing AndAlso Not opened.IsDisposed Then opened.Close()
+                             Application.DoEvents()
+                             If opened IsNot Nothing AndAlso Not opened.IsDisposed Then
+                                 ' A screen that refused to close: its lock goes the way its own close releases it.
+                                 TryCast(opened, frmZaiFwFormBase)?.ReleaseExclusion()
+                                 opened.Dispose()
+                             End If
+                             ' As MenuJobTests.MenuThread.CloseMenu: a menu that still counts a screen as open only hides itself.
+                             menu.Close()
+                             If Not menu.IsDisposed Then
+                                 menu.ReleaseExclusion()
+                                 menu.Dispose()
+                             End If
+                             Application.DoEvents()
+                             timer.Stop()
+                             RemoveHandler Application.Idle, AddressOf AnswerAll
+                             If closer IsNot Nothing Then closer.Enabled = True
+                             Trace.Listeners.Remove(listener)
+                             RemoveHandler Application.ThreadException, onError
+                         End Try
+                     End Sub)
+    End Sub
+
+    ''' <summary>Presses a function key of the screen (on its function-key bar).</summary>
+    Public Shared Sub Press(screen As Form, key As Integer)
+        FunctionBar(screen).PerformFunctionKey(key, False)
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function FunctionBar(parent As Control) As JalnorexFunctionControl
+        For Each c As Control In parent.Controls
+            Dim bar As JalnorexFunctionControl = If(TryCast(c, JalnorexFunctionControl), FunctionBar(c))
+            If bar IsNot Nothing Then Return bar
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>The shared UI thread's timer that closes modal forms (MenuJobTests.MenuThread), from Mono's timer list of this thread.</summary>
+    Private Shared Function SharedCloser() As System.Windows.Forms.Timer
+        Dim x11 As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUIX11")
+        Dim queues As Hashtable = If(x11 Is Nothing, Nothing, TryCast(x11.GetField("MessageQueues", BindingFlags.NonPublic Or BindingFlags.Static)?.GetValue(Nothing), Hashtable))
+        Dim queue As Object = queues?(Thread.CurrentThread)
+        Dim timers As ArrayList = If(queue Is Nothing, Nothing, TryCast(queue.GetType().GetField("timer_list", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(queue), ArrayList))
+        Dim tick As FieldInfo = GetType(System.Windows.Forms.Timer).GetField("Tick", BindingFlags.NonPublic Or BindingFlags.Instance)
+        If timers Is Nothing OrElse tick Is Nothing Then Return Nothing
+        Return timers.OfType(Of System.Windows.Forms.Timer)().FirstOrDefault(
+            Function(t) If(TryCast(tick.GetValue(t), EventHandler)?.GetInvocationList().Any(Function(d) d.Target Is UiThread.Common), False))
+    End Function
+
+    Private Sub AnswerAll(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+            If Not f.Modal OrElse f.IsDisposed Then Continue For
+            If answered.ContainsKey(f) Then
+                ' A form its answer left open (a refused OK) is closed, as the shared thread would have done.
+                If (Date.Now - answered(f)).TotalSeconds > 10 Then
+                    answered(f) = Date.MaxValue.AddDays(-1)
+                    f.Close()
+                End If
+                Continue For
+            End If
+            answered(f) = Date.Now
+            If TypeOf f Is FormBase Then
+                If Not answer(f) Then f.Close()
+            Else
+                Messages.Add(String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text).Concat(
+                    f.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).
+                    Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(f)))).Where(Function(t) Not String.IsNullOrEmpty(t))))
+                If Not answer(f) AndAlso Not Yes(f) Then f.Close()
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Presses Yes (or, in a box without it, OK) on a message box.</summary>
+    Public Shared Function Yes(f As Form) As Boolean
+        Return Click(f, DialogResult.Yes, "Yes") OrElse Click(f, DialogResult.OK, "OK")
+    End Function
+
+    ''' <summary>Presses No on a message box.</summary>
+    Public Shared Function No(f As Form) As Boolean
+        Return Click(f, DialogResult.No, "No")
+    End Function
+
+    Private Shared Function Click(f As Form, result As DialogResult, text As String) As Boolean
+        Dim button As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = result OrElse b.Text = text)
+        If button Is Nothing Then Return False
+        button.PerformClick()
+        Return True
+    End Function
+
+    Private Class Recorder
+        Inherits TraceListener
+        Private ReadOnly lines As List(Of String)
+        Public Sub New(lines As List(Of String))
+            Me.lines = lines
+        End Sub
+        Public Overrides Sub Write(message As String)
+            WriteLine(message)
+        End Sub
+        Public Overrides Sub WriteLine(message As String)
+            If message IsNot Nothing AndAlso message.Contains("Exception") Then lines.Add(message)
+        End Sub
+    End Class
+
+End Class

@@ -1,0 +1,53 @@
+Imports System.Data.SqlClient
+Imports Jalnorex.Ixvorio.Framework.DataAccess
+Imports Jalnorex.Ixvorio.Zai.Fw.UI
+
+''' <summary>
+''' The journal list job of 019 (mnuSpShiwakeList, frmZaiSpShiwakeList): the screen first asks for the months in
+''' frmZaiSpTsukiShitei; answered with April to April of the current period and OK, the list shows the client's
+''' vouchers of that month. Two vouchers of the test's own are seeded and removed at the end.
+''' </summary>
+<Collection("Database")>
+Public Class BSpShiwakeListJobTests
+
+    <Fact>
+    Public Sub TheListShowsTheVouchersOfTheChosenMonths()
+        Dim shown As New List(Of Integer)()
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiSpTsukiShitei" Then Return BMenuJob.Yes(f)
+                                    DirectCast(f.Controls.Find("uclFromDenpyoMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                    DirectCast(f.Controls.Find("uclToDenpyoMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                    DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
+                                    Return True
+                                End Function)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                For Each v In {New With {.Serial = 99431, .Kingaku = 4321D}, New With {.Serial = 99432, .Kingaku = 8765D}}
+                    Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES (@p0, @p1, @p2, 0, '0', @p3, 1, @p4, 5, @p4, @p4)",
+                         "0001", 1, v.Serial, New Date(2026, 4, 20), v.Kingaku)
+                Next
+                job.Run("mnuSpShiwakeList", Sub(screen)
+                                                If screen Is Nothing Then Return
+                                                Dim list As DataTable = DirectCast(DirectCast(screen.Controls.Find("dgdShiwakeDenpyo", True).Single(), Jalnorex.Ixvorio.Framework.UI.JalnorexMultiRowSheetEx).DataSource, DataTable)
+                                                shown.AddRange(list.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("SerialNumber"))))
+                                            End Sub)
+            Finally
+                Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = @p0 AND NaibuID = @p1 AND SerialNumber IN (@p2, @p3)", "0001", 1, 99431, 99432)
+            End Try
+        End Using
+        Assert.Empty(job.Errors)
+        Assert.Contains(99431, shown)
+        Assert.Contains(99432, shown)
+    End Sub
+
+    Private Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)
+        Using cmd As New SqlCommand(sql, con)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i.ToString(), values(i))
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+End Class

@@ -1,0 +1,64 @@
+Imports GrapeCity.Win.ElTabelle
+Imports Jalnorex.Ixvorio.Framework.UI
+Imports Jalnorex.Ixvorio.Zai.Fw.UI
+Imports Jalnorex.Ixvorio.Zai.Ms.UI.ServiceGateway
+
+''' <summary>
+''' The tax category guide order (003 frmZaiMsKazeiKubunSortSettei, menu mnuMsKazeiKubunSortSettei):
+''' [↑] on the second category moves it above the first, and closing saves the new order (the two
+''' categories exchange their sort numbers).
+''' </summary>
+<Collection("Database")>
+Public Class CMsKazeiKubunSortSetteiTests
+
+    Private ReadOnly ui As MenuJobTests.MenuThread = UiThread.Common
+
+    <Fact>
+    Public Sub UpOnTheSecondCategorySavesItFirst()
+        Dim context = Program.CreateMenu().UserContext
+        Dim seeded = New ZaiMsKazeiKubunBusinessLogicGW().GetData(context).ZaiFwKazeiKbnData.ToDictionary(Function(k) CStr(k.KazeiKbn), Function(k) k.SortNumber)
+        Dim before As String() = seeded.OrderBy(Function(k) k.Value).Select(Function(k) k.Key).ToArray()
+        Assert.True(before.Length >= 2)
+        Try
+            Dim failure As String = ui.Run(Function()
+                                               Dim menu As frmZaiFwMenu = Program.CreateMenu()
+                                               menu.Show()
+                                               Application.DoEvents()
+                                               Dim frm As Form = Nothing
+                                               Try
+                                                   menu.ButtonClick(New ZaiFwMenuButton() With {.MenuID = "mnuMsKazeiKubunSortSettei"}, EventArgs.Empty)
+                                                   Application.DoEvents()
+                                                   frm = Application.OpenForms.Cast(Of Form)().SingleOrDefault(Function(f) f.Name = "frmZaiMsKazeiKubunSortSettei" AndAlso f.Visible)
+                                                   If frm Is Nothing Then Return "the menu opened no screen"
+                                                   DirectCast(frm.Controls.Find("dgdKazeiKbn", True)(0), JalnorexMultiRowSheetEx).ActivePosition = New MPosition(1, 0, 0)
+                                                   DirectCast(frm.Controls.Find("btnUp", True)(0), Button).PerformClick()
+                                                   frm.Close()
+                                                   Application.DoEvents()
+                                               Finally
+                                                   ' A close that fails keeps the screen's lock; it is given up here so later tests can open screens.
+                                                   If TypeOf frm Is frmZaiFwFormBase Then DirectCast(frm, frmZaiFwFormBase).ReleaseExclusion()
+                                                   ui.CloseMenu()
+                                                   menu.Close()
+                                                   If Not menu.IsDisposed Then menu.ReleaseExclusion() : menu.Dispose()
+                                                   Application.DoEvents()
+                                               End Try
+                                               Return Nothing
+                                           End Function, TimeSpan.FromSeconds(90))
+            Assert.True(failure Is Nothing, failure)
+
+            Dim after As String() = New ZaiMsKazeiKubunBusinessLogicGW().GetData(context).ZaiFwKazeiKbnData.OrderBy(Function(k) k.SortNumber).Select(Function(k) CStr(k.KazeiKbn)).ToArray()
+            Assert.Equal(before(1), after(0))
+            Assert.Equal(before(0), after(1))
+            Assert.Equal(before.Skip(2), after.Skip(2))
+        Finally
+            ' Puts the seeded order back.
+            Dim data = New ZaiMsKazeiKubunBusinessLogicGW().GetData(context)
+            For Each k In data.ZaiFwKazeiKbnData
+                k.SortNumber = seeded(CStr(k.KazeiKbn))
+            Next
+            data.ZaiBasicInfo = Nothing
+            Call New ZaiMsKazeiKubunBusinessLogicGW().SetData(context, data)
+        End Try
+    End Sub
+
+End Class

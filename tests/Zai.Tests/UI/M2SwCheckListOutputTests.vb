@@ -1,0 +1,69 @@
+Imports System.IO
+Imports System.Reflection
+Imports Jalnorex.Ixvorio.Zai.Fw.Data
+Imports Jalnorex.Ixvorio.Zai.Fw.UI
+Imports Jalnorex.Ixvorio.Zai.Sw.UI
+
+Namespace UI
+
+    ''' <summary>
+    ''' The journal check list screen (mnuSwCheckListOutput, frmZaiSwCheckListOutput): F9 with May as the output
+    ''' months and PDF chosen prints the month's vouchers (the screen opened by its menu button); a voucher 741/131 of 7,531 written for 20 May is on the list.
+    ''' </summary>
+    <Collection("Database")>
+    Public Class M2SwCheckListOutputTests
+        Private ReadOnly ui As MenuJobTests.MenuThread = UiThread.Common
+
+        <Fact>
+        Public Sub F9ListsTheMonthsVoucher()
+            Dim ds As New ZaiShiwakeDenpyoData()
+            Dim row = ds.M_ZaiShiwakeDenpyo.NewM_ZaiShiwakeDenpyoRow()
+            row.JimushoID = "0001" : row.NaibuID = 1 : row.SerialNumber = 9861 : row.DeleteKbn = False : row.KessanKbn = "0"
+            row.DenpyoDate = New Date(2026, 5, 20) : row.KariKamokuNaibuID = 7 : row.KashiKamokuNaibuID = 2
+            row.KariKazeiKbn = 0 : row.KashiKazeiKbn = 0 : row.KariZeiritsuKbn = "0" : row.KashiZeiritsuKbn = "0"
+            row.KariInputKbn = "0" : row.KashiInputKbn = "0" : row.Kingaku = 7531 : row.KariHasseigaku = 7531 : row.KashiHasseigaku = 7531
+            row.Tekiyo = "checklist" : row.DenpyoNumber = 61 : row.InputSortNumber = 9861
+            ds.M_ZaiShiwakeDenpyo.AddM_ZaiShiwakeDenpyoRow(row)
+            Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
+            Directory.CreateDirectory(dir)
+            Dim before = Directory.GetFiles(dir)
+            Dim failure As String
+            Try
+                Call New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiShiwakeDenpyoDac().InsertInfo(ds, UserID:="zai01")
+                failure = ui.Run(Function()
+                                     Dim menu As frmZaiFwMenu = Program.CreateMenu()
+                                     Try
+                                         menu.Show()
+                                         Application.DoEvents()
+                                         menu.ButtonClick(New ZaiFwMenuButton() With {.MenuID = "mnuSwCheckListOutput"}, EventArgs.Empty)
+                                         Application.DoEvents()
+                                         Dim f As frmZaiSwCheckListOutput = Application.OpenForms.OfType(Of frmZaiSwCheckListOutput)().FirstOrDefault()
+                                         If f Is Nothing Then Return "the menu opened no screen"
+                                         DirectCast(f.Controls.Find("optPdf", True)(0), RadioButton).Checked = True
+                                         DirectCast(f.Controls.Find("uclOutputFromMonth", True)(0), ZaiFwTsukiAppointTextEditor).Value = 5
+                                         DirectCast(f.Controls.Find("uclOutputToMonth", True)(0), ZaiFwTsukiAppointTextEditor).Value = 5
+                                         GetType(frmZaiSwCheckListOutput).GetMethod("frmZaiSwCheckListOutput_F9KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
+                                         Application.DoEvents()
+                                         f.Close()
+                                         Return Nothing
+                                     Finally
+                                         ui.CloseMenu()
+                                         If Not menu.IsDisposed Then
+                                             menu.Close()
+                                             If Not menu.IsDisposed Then menu.ReleaseExclusion() : menu.Dispose()
+                                         End If
+                                     End Try
+                                 End Function, TimeSpan.FromSeconds(90))
+            Finally
+                Call New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiShiwakeDenpyoDac().DeleteInfo("0001", 1, 9861)
+            End Try
+            Assert.True(failure Is Nothing, failure)
+            Dim printed As String = Directory.GetFiles(dir).Except(before).Select(Function(p) File.ReadAllText(p)).
+                                    SingleOrDefault(Function(t) t.StartsWith("Report: ZaiSwCheckList"))
+            Assert.True(printed IsNot Nothing, "no check list was printed")
+            Assert.Contains("7,531", printed)
+        End Sub
+
+    End Class
+
+End Namespace

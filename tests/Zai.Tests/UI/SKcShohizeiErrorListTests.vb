@@ -1,0 +1,48 @@
+Imports System.Reflection
+Imports Jalnorex.Ixvorio.Zai.Fw.Data
+Imports Jalnorex.Ixvorio.Zai.Fw.UI
+Imports Jalnorex.Ixvorio.Zai.Kc.UI
+
+Namespace UI
+
+    ''' <summary>
+    ''' The consumption-tax error check (mnuKcShohizeiErrorList, frmZaiKcShohizeiErrorList): its period dialog
+    ''' answered with May to May and OK, the screen lists the month's voucher whose debit tax category is none of the
+    ''' client's (50), among its error vouchers.
+    ''' </summary>
+    <Collection("Database")>
+    Public Class SKcShohizeiErrorListTests
+
+        <Fact>
+        Public Sub TheMonthsVoucherWithAnUnknownTaxCategoryIsListed()
+            Dim ds As New ZaiShiwakeDenpyoData()
+            Dim row = ds.M_ZaiShiwakeDenpyo.NewM_ZaiShiwakeDenpyoRow()
+            row.JimushoID = "0001" : row.NaibuID = 1 : row.SerialNumber = 9871 : row.DeleteKbn = False : row.KessanKbn = "0"
+            row.DenpyoDate = New Date(2026, 5, 21) : row.KariKamokuNaibuID = 7 : row.KashiKamokuNaibuID = 2
+            row.KariKazeiKbn = 50 : row.KashiKazeiKbn = 0 : row.KariZeiritsuKbn = "0" : row.KashiZeiritsuKbn = "0"
+            row.KariInputKbn = "0" : row.KashiInputKbn = "0" : row.Kingaku = 4321 : row.Tekiyo = "kc error" : row.InputSortNumber = 9871
+            ds.M_ZaiShiwakeDenpyo.AddM_ZaiShiwakeDenpyoRow(row)
+            Dim listed As Integer() = Nothing
+            Dim job As New BMenuJob(Function(f)
+                                        If TypeOf f IsNot frmZaiKcShohizeiErrorCheckKikanSettei Then Return False
+                                        DirectCast(f.Controls.Find("uclFromCheckKikan", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 5
+                                        DirectCast(f.Controls.Find("uclToCheckKikan", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 5
+                                        DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
+                                        Return True
+                                    End Function)
+            Try
+                Call New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiShiwakeDenpyoDac().InsertInfo(ds, UserID:="zai01")
+                job.Run("mnuKcShohizeiErrorList", Sub(screen)
+                                                      Assert.IsType(Of frmZaiKcShohizeiErrorList)(screen)
+                                                      listed = DirectCast(GetType(frmZaiKcShohizeiErrorList).GetProperty("ShohizeiErrorSerialNumber", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(screen), Integer())
+                                                  End Sub)
+            Finally
+                Call New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiShiwakeDenpyoDac().DeleteInfo("0001", 1, 9871)
+            End Try
+            Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+            Assert.Contains(9871, listed)
+        End Sub
+
+    End Class
+
+End Namespace
