@@ -1456,7 +1456,8 @@ GO
 -- (M_ZaiShiwakeDenpyo, DeleteKbn 0) dated @FromDate-@ToDate as one line: the side (Side '0' debit, '1' credit), its
 -- account, sub-account and department, tax category (KazeiKbn), rate (ZeiritsuKbn, with the rate of M_ZaiZeiritsu in force
 -- on the voucher date), input kind (InputKbn '1' tax kept apart, else tax included), the voucher amount (Kingaku) and the
--- side's tax (KariUkeShohizei + KariBaraiShohizei), both signed + on the side the category stands on
+-- side's tax (KariUkeShohizei + KariBaraiShohizei), the amount of a side whose tax is kept apart (InputKbn '1') its own
+-- Hasseigaku (the voucher's Kingaku is the gross: 031 ZaiFw2DenpyoSearchLogic.GetHasseigaku), both signed + on the side the category stands on
 -- (M_ZaiKazeiKbn.KariKashiKbn) and - on the other (a return); SideKingaku the amount as it stands on the side. Settlement vouchers (KessanKbn 2) only when @IsKessan is '1';
 -- the vouchers whose SerialNumber is in the comma-separated @ErrorSerialNumber (the error vouchers the user set aside)
 -- are left out.
@@ -1474,14 +1475,14 @@ RETURN (
       FROM (SELECT D.SerialNumber, CAST(D.DenpyoDate AS datetime) AS DenpyoDate, D.KessanKbn, '0' AS Side,
                    D.KariKamokuNaibuID AS KamokuNaibuID, D.KariHojoNaibuID AS HojoNaibuID, D.KariBumonNaibuID AS BumonNaibuID,
                    ISNULL(D.KariKazeiKbn, 0) AS KazeiKbn, D.KariZeiritsuKbn AS ZeiritsuKbn, D.KariInputKbn AS InputKbn,
-                   ISNULL(D.Kingaku, 0) AS Kingaku, ISNULL(D.KariKariUkeShohizei, 0) + ISNULL(D.KariKariBaraiShohizei, 0) AS Zeigaku
+                   CASE WHEN D.KariInputKbn = '1' THEN ISNULL(D.KariHasseigaku, 0) ELSE ISNULL(D.Kingaku, 0) END AS Kingaku, ISNULL(D.KariKariUkeShohizei, 0) + ISNULL(D.KariKariBaraiShohizei, 0) AS Zeigaku
               FROM M_ZaiShiwakeDenpyo AS D
              WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0 AND D.KariKamokuNaibuID IS NOT NULL
             UNION ALL
             SELECT D.SerialNumber, CAST(D.DenpyoDate AS datetime), D.KessanKbn, '1',
                    D.KashiKamokuNaibuID, D.KashiHojoNaibuID, D.KashiBumonNaibuID,
                    ISNULL(D.KashiKazeiKbn, 0), D.KashiZeiritsuKbn, D.KashiInputKbn,
-                   ISNULL(D.Kingaku, 0), ISNULL(D.KashiKariUkeShohizei, 0) + ISNULL(D.KashiKariBaraiShohizei, 0)
+                   CASE WHEN D.KashiInputKbn = '1' THEN ISNULL(D.KashiHasseigaku, 0) ELSE ISNULL(D.Kingaku, 0) END, ISNULL(D.KashiKariUkeShohizei, 0) + ISNULL(D.KashiKariBaraiShohizei, 0)
               FROM M_ZaiShiwakeDenpyo AS D
              WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0 AND D.KashiKamokuNaibuID IS NOT NULL) AS S
       LEFT JOIN M_ZaiKazeiKbn AS C ON C.JimushoID = @JimushoID AND C.NaibuID = @NaibuID AND C.KazeiKbn = S.KazeiKbn
@@ -1519,9 +1520,10 @@ RETURN (
 )
 GO
 
--- UF_ZaiShGetDenpyoShukei: UF_ZaiShGetDenpyoShukeiBase over the months @FromMonth-@ToMonth (1-12 from the first day of the
--- fiscal year that ends @ToJigyoNendo; 13 the settlement month, on the dates of month 12; 14-16 the months after the year).
--- The settlement vouchers count when the months hold 13.
+-- UF_ZaiShGetDenpyoShukei: UF_ZaiShGetDenpyoShukeiBase over the months @FromMonth-@ToMonth of the client's current year
+-- (months as the screens pass them, Tsuki: from the first day of the one to the last of the other in UF_ZaiFwGetTsukiInfo,
+-- KiKbn 1; 13 the settlement month, on the dates of month 12). The settlement vouchers count when @ToMonth is 13.
+-- @ToJigyoNendo is taken and not used: the year is the client's (M_CmmKomonsakiInfo).
 CREATE FUNCTION UF_ZaiShGetDenpyoShukei (@JimushoID nvarchar(20), @NaibuID int, @ToJigyoNendo datetime, @FromMonth int,
     @ToMonth int, @YosokuKbn int, @ErrorSerialNumber nvarchar(max))
 RETURNS TABLE
@@ -1529,9 +1531,9 @@ AS
 RETURN (
     SELECT B.*
       FROM UF_ZaiShGetDenpyoShukeiBase(@JimushoID, @NaibuID, @ToJigyoNendo,
-               DATEADD(month, CASE WHEN CAST(@FromMonth AS int) > 13 THEN CAST(@FromMonth AS int) - 1 WHEN CAST(@FromMonth AS int) = 13 THEN 12 ELSE CAST(@FromMonth AS int) END - 1, DATEADD(day, 1, DATEADD(year, -1, CAST(@ToJigyoNendo AS datetime)))),
-               DATEADD(day, -1, DATEADD(month, CASE WHEN CAST(@ToMonth AS int) > 13 THEN CAST(@ToMonth AS int) - 1 WHEN CAST(@ToMonth AS int) = 13 THEN 12 ELSE CAST(@ToMonth AS int) END, DATEADD(day, 1, DATEADD(year, -1, CAST(@ToJigyoNendo AS datetime))))),
-               CASE WHEN CAST(@FromMonth AS int) <= 13 AND CAST(@ToMonth AS int) >= 13 THEN '1' ELSE '0' END, @YosokuKbn, @ErrorSerialNumber) AS B
+               (SELECT F.KikanFrom FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, 1) AS F WHERE F.KiKbn = CAST(1 AS int) AND F.Tsuki = @FromMonth),
+               (SELECT T.KikanTo FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, 1) AS T WHERE T.KiKbn = CAST(1 AS int) AND T.Tsuki = @ToMonth),
+               CASE WHEN CAST(@ToMonth AS int) = 13 THEN '1' ELSE '0' END, @YosokuKbn, @ErrorSerialNumber) AS B
 )
 GO
 
@@ -1586,9 +1588,9 @@ RETURN (
 GO
 
 -- UF_ZaiShGetDenpyoUchiwake: UF_ZaiShGetDenpyoUchiwakeBase over the months @FromMonth-@ToMonth of the year @KiKbn (1 the
--- fiscal year that ends @ToJigyoNendo, 0 the year after it, 2-5 one to four years before it; months 1-12 from its first
--- day, 13 the settlement month on the dates of month 12, 14-16 the months after the year). Settlement vouchers count
--- when @KessanShiwakeKbn is 1.
+-- client's current year, 0 the year after it, 2-5 one to four years before it; months as the screens pass them, Tsuki:
+-- from the first day of the one to the last of the other in UF_ZaiFwGetTsukiInfo, 13 the settlement month on the dates of
+-- month 12). Settlement vouchers count when @KessanShiwakeKbn is 1.
 CREATE FUNCTION UF_ZaiShGetDenpyoUchiwake (@JimushoID nvarchar(20), @NaibuID int, @ToJigyoNendo datetime, @KiKbn int,
     @FromMonth int, @ToMonth int, @JigyoKbnFlg bit, @KessanShiwakeKbn bit, @HojoMeisaiKbn nvarchar(2), @ErrorSerialNumber nvarchar(max))
 RETURNS TABLE
@@ -1596,15 +1598,15 @@ AS
 RETURN (
     SELECT B.*
       FROM UF_ZaiShGetDenpyoUchiwakeBase(@JimushoID, @NaibuID, @ToJigyoNendo, @KiKbn,
-               DATEADD(month, CASE WHEN CAST(@FromMonth AS int) > 13 THEN CAST(@FromMonth AS int) - 1 WHEN CAST(@FromMonth AS int) = 13 THEN 12 ELSE CAST(@FromMonth AS int) END - 1, DATEADD(day, 1, DATEADD(year, CASE WHEN CAST(@KiKbn AS int) = 0 THEN 0 ELSE -CAST(@KiKbn AS int) END, CAST(@ToJigyoNendo AS datetime)))),
-               DATEADD(day, -1, DATEADD(month, CASE WHEN CAST(@ToMonth AS int) > 13 THEN CAST(@ToMonth AS int) - 1 WHEN CAST(@ToMonth AS int) = 13 THEN 12 ELSE CAST(@ToMonth AS int) END, DATEADD(day, 1, DATEADD(year, CASE WHEN CAST(@KiKbn AS int) = 0 THEN 0 ELSE -CAST(@KiKbn AS int) END, CAST(@ToJigyoNendo AS datetime))))),
+               (SELECT F.KikanFrom FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS F WHERE F.KiKbn = CAST(@KiKbn AS int) AND F.Tsuki = @FromMonth),
+               (SELECT T.KikanTo FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS T WHERE T.KiKbn = CAST(@KiKbn AS int) AND T.Tsuki = @ToMonth),
                CASE WHEN CAST(@KessanShiwakeKbn AS int) = 1 THEN '1' ELSE '0' END, @JigyoKbnFlg, @HojoMeisaiKbn, 0, @ErrorSerialNumber) AS B
 )
 GO
 
 
--- UF_ZaiShGetKamokuShukeihyo: the consumption-tax account summary of the months @FromMonth-@ToMonth of the year @KiKbn (as
--- UF_ZaiShGetDenpyoUchiwake, the year from M_CmmKomonsakiInfo.ToJigyoNendo), in the columns of C_ZaiShKamokuShukeiMeisai:
+-- UF_ZaiShGetKamokuShukeihyo: the consumption-tax account summary of the months @FromMonth-@ToMonth (Tsuki) of the year
+-- @KiKbn (as UF_ZaiShGetDenpyoUchiwake), in the columns of C_ZaiShKamokuShukeiMeisai:
 -- one row per account in use (M_ZaiKanjoKamoku.ShiyoKbn 1), and per sub-account when @HojoMeisaiKbn is '1' (KamokuKbn '2'),
 -- with the period's change of the account (KichuZogengaku: debit - credit for a debit account, credit - debit for a credit
 -- account) and the amounts of its journal lines (UF_ZaiShGetShiwakeZeiMeisai) by tax category: FukazeiTorihiki 0,
@@ -1666,8 +1668,8 @@ RETURN (
                    SUM(CASE WHEN (M.KazeiKbn IN (42, 43, 52, 53, 62, 63)) AND M.NationalTexRate = 6.24 THEN M.Kingaku ELSE 0 END) AS TokuteiKazeiShiire6_24percent,
                    SUM(CASE WHEN (M.KazeiKbn IN (42, 43, 52, 53, 62, 63)) AND M.NationalTexRate = 7.8 THEN M.Kingaku ELSE 0 END) AS TokuteiKazeiShiire7_8percent
               FROM UF_ZaiShGetShiwakeZeiMeisai(@JimushoID, @NaibuID,
-                       (SELECT DATEADD(month, CASE WHEN CAST(@FromMonth AS int) > 13 THEN CAST(@FromMonth AS int) - 1 WHEN CAST(@FromMonth AS int) = 13 THEN 12 ELSE CAST(@FromMonth AS int) END - 1, DATEADD(day, 1, DATEADD(year, CASE WHEN CAST(@KiKbn AS int) = 0 THEN 0 ELSE -CAST(@KiKbn AS int) END, CAST(C.ToJigyoNendo AS datetime)))) FROM M_CmmKomonsakiInfo AS C WHERE C.JimushoID = @JimushoID AND C.NaibuID = @NaibuID),
-                       (SELECT DATEADD(day, -1, DATEADD(month, CASE WHEN CAST(@ToMonth AS int) > 13 THEN CAST(@ToMonth AS int) - 1 WHEN CAST(@ToMonth AS int) = 13 THEN 12 ELSE CAST(@ToMonth AS int) END, DATEADD(day, 1, DATEADD(year, CASE WHEN CAST(@KiKbn AS int) = 0 THEN 0 ELSE -CAST(@KiKbn AS int) END, CAST(C.ToJigyoNendo AS datetime))))) FROM M_CmmKomonsakiInfo AS C WHERE C.JimushoID = @JimushoID AND C.NaibuID = @NaibuID),
+                       (SELECT F.KikanFrom FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS F WHERE F.KiKbn = CAST(@KiKbn AS int) AND F.Tsuki = @FromMonth),
+                       (SELECT T.KikanTo FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS T WHERE T.KiKbn = CAST(@KiKbn AS int) AND T.Tsuki = @ToMonth),
                        CASE WHEN CAST(@KessanShiwakeKbn AS int) = 1 THEN '1' ELSE '0' END, @ErrorSerialNumber) AS M
              GROUP BY M.KamokuNaibuID, CASE WHEN @HojoMeisaiKbn = '1' THEN ISNULL(M.HojoNaibuID, 0) ELSE 0 END) AS A
         ON A.KamokuNaibuID = L.KamokuNaibuID AND A.HojoNaibuID = L.HojoNaibuID

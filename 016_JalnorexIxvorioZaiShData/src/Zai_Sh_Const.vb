@@ -273,20 +273,6 @@ Public Class ZaiShConst
         KamotsuHenkanHiKazei30PerKojo = 108
         KamotsuHenkan30PerKojo = 109
 
-        ' The names the consumption-tax breakdown screen gives the base sheets above.
-        KazeiHyojunGaku = 0
-        KashidaoshiKaishu = 1
-        HenkantouTaika = 4
-        Kashidaore = 5
-        KazeiShiire80 = 8
-        KazeiShiireHenkan80 = 9
-        KazeiShiire50 = 10
-        KazeiShiireHenkan50 = 11
-        KazeiShiire70 = 12
-        KazeiShiireHenkan70 = 13
-        KazeiShiire30 = 14
-        KazeiShiireHenkan30 = 15
-
         ' The grid kinds inside the breakdown screen's sales and purchase sheets (each its own value).
         ZaiKcShohizeiTsukeUriage = 200
         ZaiKcShohizeiTsukeSonotaUriage = 201

@@ -217,7 +217,7 @@ Partial Public Class frmZaiKcShohizeiKeisanUchiwakeHyo
         Me._f3KeyText = Me.uclBaseFunction.F3KeyText
 
         '内訳表ユーザーコントロールの生成
-        Me.ucKazeiHyojunGaku = New frmZaiKcShohizeiKeisanUriage(ShohizeiUchiwakeID.KazeiHyojunGaku)
+        Me.ucKazeiHyojunGaku = New frmZaiKcShohizeiKeisanUriage(ShohizeiUchiwakeID.KazeiHyojun)
         ' Each table is built once, docked to fill the panel and hidden. Switching types only
         ' toggles visibility and reloads data through ShowData. Each child index given to
         ' SetChildIndex equals the combo Value code of that table.
@@ -226,7 +226,7 @@ Partial Public Class frmZaiKcShohizeiKeisanUchiwakeHyo
         Me.pnlUchiwakehyo.Controls.Add(Me.ucKazeiHyojunGaku)
         Me.pnlUchiwakehyo.Controls.SetChildIndex(Me.ucKazeiHyojunGaku, 0)
 
-        Me.ucKashidaoshiKaishu = New frmZaiKcShohizeiKeisanUriage(ShohizeiUchiwakeID.KashidaoshiKaishu)
+        Me.ucKashidaoshiKaishu = New frmZaiKcShohizeiKeisanUriage(ShohizeiUchiwakeID.KashiDaoreKaishu)
         Me.ucKashidaoshiKaishu.Dock = DockStyle.Fill
         Me.ucKashidaoshiKaishu.Visible = False
         Me.pnlUchiwakehyo.Controls.Add(Me.ucKashidaoshiKaishu)
@@ -244,13 +244,13 @@ Partial Public Class frmZaiKcShohizeiKeisanUchiwakeHyo
         Me.pnlUchiwakehyo.Controls.Add(Me.uclKazeiKamotsu)
         Me.pnlUchiwakehyo.Controls.SetChildIndex(Me.uclKazeiKamotsu, 3)
 
-        Me.ucHenkantouTaika = New frmZaiKcShohizeiKeisanUriage(ShohizeiUchiwakeID.HenkantouTaika)
+        Me.ucHenkantouTaika = New frmZaiKcShohizeiKeisanUriage(ShohizeiUchiwakeID.HenkantoTaika)
         Me.ucHenkantouTaika.Dock = DockStyle.Fill
         Me.ucHenkantouTaika.Visible = False
         Me.pnlUchiwakehyo.Controls.Add(Me.ucHenkantouTaika)
         Me.pnlUchiwakehyo.Controls.SetChildIndex(Me.ucHenkantouTaika, 4)
 
-        Me.ucKashidaore = New frmZaiKcShohizeiKeisanUriage(ShohizeiUchiwakeID.Kashidaore)
+        Me.ucKashidaore = New frmZaiKcShohizeiKeisanUriage(ShohizeiUchiwakeID.KashiDaoreZeigaku)
         Me.ucKashidaore.Dock = DockStyle.Fill
         Me.ucKashidaore.Visible = False
         Me.pnlUchiwakehyo.Controls.Add(Me.ucKashidaore)
@@ -268,49 +268,49 @@ Partial Public Class frmZaiKcShohizeiKeisanUchiwakeHyo
         Me.pnlUchiwakehyo.Controls.Add(Me.ucKazeiShiireHenkan)
         Me.pnlUchiwakehyo.Controls.SetChildIndex(Me.ucKazeiShiireHenkan, 6)
 
-        Me.ucKazeiShiire80 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.KazeiShiire80)
+        Me.ucKazeiShiire80 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.KazeiShiire80PerKojo)
         Me.ucKazeiShiire80.Dock = DockStyle.Fill
         Me.ucKazeiShiire80.Visible = False
         Me.pnlUchiwakehyo.Controls.Add(Me.ucKazeiShiire80)
         Me.pnlUchiwakehyo.Controls.SetChildIndex(Me.ucKazeiShiire80, 8)
 
-        Me.ucKazeiShiireHenkan80 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.KazeiShiireHenkan80)
+        Me.ucKazeiShiireHenkan80 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.KazeiShiireHenkan80PerKojo)
         Me.ucKazeiShiireHenkan80.Dock = DockStyle.Fill
         Me.ucKazeiShiireHenkan80.Visible = False
         Me.pnlUchiwakehyo.Controls.Add(Me.ucKazeiShiireHenkan80)
         Me.pnlUchiwakehyo.Controls.SetChildIndex(Me.ucKazeiShiireHenkan80, 9)
 
-        Me.ucKazeiShiire70 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.KazeiShiire70)
+        Me.ucKazeiShiire70 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.KazeiShiire70PerKojo)
         Me.ucKazeiShiire70.Dock = DockStyle.Fill
         Me.ucKazeiShiire70.Visible = False
         Me.pnlUchiwakehyo.Controls.Add(Me.ucKazeiShiire70)
         Me.pnlUchiwakehyo.Controls.SetChildIndex(Me.ucKazeiShiire70, 12)
 
-        Me.ucKazeiShiireHenkan70 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.KazeiShiireHenkan70)
+        Me.ucKazeiShiireHenkan70 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.KazeiShiireHenkan70PerKojo)
         Me.ucKazeiShiireHenkan70.Dock = DockStyle.Fill
         Me.ucKazeiShiireHenkan70.Visible = False
         Me.pnlUchiwakehyo.Controls.Add(Me.ucKazeiShiireHenkan70)
         Me.pnlUchiwakehyo.Controls.SetChildIndex(Me.ucKazeiShiireHenkan70, 13)
 
-        Me.ucKazeiShiire50 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.KazeiShiire50)
+        Me.ucKazeiShiire50 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.KazeiShiire50PerKojo)
         Me.ucKazeiShiire50.Dock = DockStyle.Fill
         Me.ucKazeiShiire50.Visible = False
         Me.pnlUchiwakehyo.Controls.Add(Me.ucKazeiShiire50)
         Me.pnlUchiwakehyo.Controls.SetChildIndex(Me.ucKazeiShiire50, 10)
 
-        Me.ucKazeiShiireHenkan50 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.KazeiShiireHenkan50)
+        Me.ucKazeiShiireHenkan50 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.KazeiShiireHenkan50PerKojo)
         Me.ucKazeiShiireHenkan50.Dock = DockStyle.Fill
         Me.ucKazeiShiireHenkan50.Visible = False
         Me.pnlUchiwakehyo.Controls.Add(Me.ucKazeiShiireHenkan50)
         Me.pnlUchiwakehyo.Controls.SetChildIndex(Me.ucKazeiShiireHenkan50, 11)
 
-        Me.ucKazeiShiire30 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.KazeiShiire30)
+        Me.ucKazeiShiire30 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.KazeiShiire30PerKojo)
         Me.ucKazeiShiire30.Dock = DockStyle.Fill
         Me.ucKazeiShiire30.Visible = False
         Me.pnlUchiwakehyo.Controls.Add(Me.ucKazeiShiire30)
         Me.pnlUchiwakehyo.Controls.SetChildIndex(Me.ucKazeiShiire30, 14)
 
-        Me.ucKazeiShiireHenkan30 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.KazeiShiireHenkan30)
+        Me.ucKazeiShiireHenkan30 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.KazeiShiireHenkan30PerKojo)
         Me.ucKazeiShiireHenkan30.Dock = DockStyle.Fill
         Me.ucKazeiShiireHenkan30.Visible = False
         Me.pnlUchiwakehyo.Controls.Add(Me.ucKazeiShiireHenkan30)
@@ -887,35 +887,35 @@ Partial Public Class frmZaiKcShohizeiKeisanUchiwakeHyo
             ' Every code listed in the combo has a case here. An ID without one leaves
             ' targetUchiwakehyo as Nothing, which the property setter cannot accept.
             Select Case visibledUchiwakehyo
-                Case ShohizeiUchiwakeID.KazeiHyojunGaku
+                Case ShohizeiUchiwakeID.KazeiHyojun
                     targetUchiwakehyo = Me.ucKazeiHyojunGaku
-                Case ShohizeiUchiwakeID.KashidaoshiKaishu
+                Case ShohizeiUchiwakeID.KashiDaoreKaishu
                     targetUchiwakehyo = Me.ucKashidaoshiKaishu
                 Case ShohizeiUchiwakeID.KazeiShiire
                     targetUchiwakehyo = Me.ucKazeiShiire
                 Case ShohizeiUchiwakeID.KazeiKamotsu
                     targetUchiwakehyo = Me.uclKazeiKamotsu
-                Case ShohizeiUchiwakeID.HenkantouTaika
+                Case ShohizeiUchiwakeID.HenkantoTaika
                     targetUchiwakehyo = Me.ucHenkantouTaika
-                Case ShohizeiUchiwakeID.Kashidaore
+                Case ShohizeiUchiwakeID.KashiDaoreZeigaku
                     targetUchiwakehyo = Me.ucKashidaore
                 Case ShohizeiUchiwakeID.KazeiShiireHenkan
                     targetUchiwakehyo = Me.ucKazeiShiireHenkan
-                Case ShohizeiUchiwakeID.KazeiShiire80
+                Case ShohizeiUchiwakeID.KazeiShiire80PerKojo
                     targetUchiwakehyo = Me.ucKazeiShiire80
-                Case ShohizeiUchiwakeID.KazeiShiireHenkan80
+                Case ShohizeiUchiwakeID.KazeiShiireHenkan80PerKojo
                     targetUchiwakehyo = Me.ucKazeiShiireHenkan80
-                Case ShohizeiUchiwakeID.KazeiShiire70
+                Case ShohizeiUchiwakeID.KazeiShiire70PerKojo
                     targetUchiwakehyo = Me.ucKazeiShiire70
-                Case ShohizeiUchiwakeID.KazeiShiireHenkan70
+                Case ShohizeiUchiwakeID.KazeiShiireHenkan70PerKojo
                     targetUchiwakehyo = Me.ucKazeiShiireHenkan70
-                Case ShohizeiUchiwakeID.KazeiShiire50
+                Case ShohizeiUchiwakeID.KazeiShiire50PerKojo
                     targetUchiwakehyo = Me.ucKazeiShiire50
-                Case ShohizeiUchiwakeID.KazeiShiireHenkan50
+                Case ShohizeiUchiwakeID.KazeiShiireHenkan50PerKojo
                     targetUchiwakehyo = Me.ucKazeiShiireHenkan50
-                Case ShohizeiUchiwakeID.KazeiShiire30
+                Case ShohizeiUchiwakeID.KazeiShiire30PerKojo
                     targetUchiwakehyo = Me.ucKazeiShiire30
-                Case ShohizeiUchiwakeID.KazeiShiireHenkan30
+                Case ShohizeiUchiwakeID.KazeiShiireHenkan30PerKojo
                     targetUchiwakehyo = Me.ucKazeiShiireHenkan30
                 Case ShohizeiUchiwakeID.Tanaoroshi
                     targetUchiwakehyo = Me.ucTanaoroshi

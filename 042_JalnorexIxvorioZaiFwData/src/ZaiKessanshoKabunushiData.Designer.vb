@@ -575,7 +575,7 @@ Partial Public Class ZaiKessanshoKabunushiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiKessanshoKabunushiRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal Shihonkin As Decimal, ByVal ShihonJunbikin As String, ByVal SonotaShihonjoyokin As String, ByVal ShihonjoyokinGokei As String, ByVal RiekiJunbikin As String, ByVal Tsumitatekin1 As String, ByVal Tsumitatekin2 As String, ByVal KurinobeRiekiJoyokin As String, ByVal RiekiJoyokinGokei As String, ByVal JikoKabusiki As String, ByVal KabunushiShihonGokei As String, ByVal SonotaYukashokenHyokasagakukin As String, ByVal KurinobeHedgeSonneki As String, ByVal HyokaKansanSagakutoGokei As String, ByVal ShinkabuYoyakuken As String, ByVal JunShisanGokei As String, ByVal Renban As Integer, ByVal LineItemName As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiKessanshoKabunushiRow
+        Public Overloads Function AddM_ZaiKessanshoKabunushiRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal Shihonkin As Decimal, ByVal ShihonJunbikin As Decimal, ByVal SonotaShihonjoyokin As Decimal, ByVal ShihonjoyokinGokei As Decimal, ByVal RiekiJunbikin As Decimal, ByVal Tsumitatekin1 As Decimal, ByVal Tsumitatekin2 As Decimal, ByVal KurinobeRiekiJoyokin As Decimal, ByVal RiekiJoyokinGokei As Decimal, ByVal JikoKabusiki As Decimal, ByVal KabunushiShihonGokei As Decimal, ByVal SonotaYukashokenHyokasagakukin As Decimal, ByVal KurinobeHedgeSonneki As Decimal, ByVal HyokaKansanSagakutoGokei As Decimal, ByVal ShinkabuYoyakuken As Decimal, ByVal JunShisanGokei As Decimal, ByVal Renban As Integer, ByVal LineItemName As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiKessanshoKabunushiRow
             Dim rowM_ZaiKessanshoKabunushiRow As M_ZaiKessanshoKabunushiRow = CType(Me.NewRow,M_ZaiKessanshoKabunushiRow)
             Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, Shihonkin, ShihonJunbikin, SonotaShihonjoyokin, ShihonjoyokinGokei, RiekiJunbikin, Tsumitatekin1, Tsumitatekin2, KurinobeRiekiJoyokin, RiekiJoyokinGokei, JikoKabusiki, KabunushiShihonGokei, SonotaYukashokenHyokasagakukin, KurinobeHedgeSonneki, HyokaKansanSagakutoGokei, ShinkabuYoyakuken, JunShisanGokei, Renban, LineItemName, RowVersion, LastUpdateUserID, LastUpdateTime}
             rowM_ZaiKessanshoKabunushiRow.ItemArray = columnValuesArray
@@ -634,35 +634,35 @@ Partial Public Class ZaiKessanshoKabunushiData
             MyBase.Columns.Add(Me.columnNaibuID)
             Me.columnShihonkin = New Global.System.Data.DataColumn("Shihonkin", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShihonkin)
-            Me.columnShihonJunbikin = New Global.System.Data.DataColumn("ShihonJunbikin", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShihonJunbikin = New Global.System.Data.DataColumn("ShihonJunbikin", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShihonJunbikin)
-            Me.columnSonotaShihonjoyokin = New Global.System.Data.DataColumn("SonotaShihonjoyokin", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSonotaShihonjoyokin = New Global.System.Data.DataColumn("SonotaShihonjoyokin", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSonotaShihonjoyokin)
-            Me.columnShihonjoyokinGokei = New Global.System.Data.DataColumn("ShihonjoyokinGokei", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShihonjoyokinGokei = New Global.System.Data.DataColumn("ShihonjoyokinGokei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShihonjoyokinGokei)
-            Me.columnRiekiJunbikin = New Global.System.Data.DataColumn("RiekiJunbikin", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnRiekiJunbikin = New Global.System.Data.DataColumn("RiekiJunbikin", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRiekiJunbikin)
-            Me.columnTsumitatekin1 = New Global.System.Data.DataColumn("Tsumitatekin1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTsumitatekin1 = New Global.System.Data.DataColumn("Tsumitatekin1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsumitatekin1)
-            Me.columnTsumitatekin2 = New Global.System.Data.DataColumn("Tsumitatekin2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTsumitatekin2 = New Global.System.Data.DataColumn("Tsumitatekin2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsumitatekin2)
-            Me.columnKurinobeRiekiJoyokin = New Global.System.Data.DataColumn("KurinobeRiekiJoyokin", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKurinobeRiekiJoyokin = New Global.System.Data.DataColumn("KurinobeRiekiJoyokin", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKurinobeRiekiJoyokin)
-            Me.columnRiekiJoyokinGokei = New Global.System.Data.DataColumn("RiekiJoyokinGokei", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnRiekiJoyokinGokei = New Global.System.Data.DataColumn("RiekiJoyokinGokei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRiekiJoyokinGokei)
-            Me.columnJikoKabusiki = New Global.System.Data.DataColumn("JikoKabusiki", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnJikoKabusiki = New Global.System.Data.DataColumn("JikoKabusiki", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnJikoKabusiki)
-            Me.columnKabunushiShihonGokei = New Global.System.Data.DataColumn("KabunushiShihonGokei", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKabunushiShihonGokei = New Global.System.Data.DataColumn("KabunushiShihonGokei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKabunushiShihonGokei)
-            Me.columnSonotaYukashokenHyokasagakukin = New Global.System.Data.DataColumn("SonotaYukashokenHyokasagakukin", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSonotaYukashokenHyokasagakukin = New Global.System.Data.DataColumn("SonotaYukashokenHyokasagakukin", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSonotaYukashokenHyokasagakukin)
-            Me.columnKurinobeHedgeSonneki = New Global.System.Data.DataColumn("KurinobeHedgeSonneki", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKurinobeHedgeSonneki = New Global.System.Data.DataColumn("KurinobeHedgeSonneki", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKurinobeHedgeSonneki)
-            Me.columnHyokaKansanSagakutoGokei = New Global.System.Data.DataColumn("HyokaKansanSagakutoGokei", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnHyokaKansanSagakutoGokei = New Global.System.Data.DataColumn("HyokaKansanSagakutoGokei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHyokaKansanSagakutoGokei)
-            Me.columnShinkabuYoyakuken = New Global.System.Data.DataColumn("ShinkabuYoyakuken", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShinkabuYoyakuken = New Global.System.Data.DataColumn("ShinkabuYoyakuken", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShinkabuYoyakuken)
-            Me.columnJunShisanGokei = New Global.System.Data.DataColumn("JunShisanGokei", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnJunShisanGokei = New Global.System.Data.DataColumn("JunShisanGokei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnJunShisanGokei)
             Me.columnRenban = New Global.System.Data.DataColumn("Renban", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRenban)
@@ -897,10 +897,10 @@ Partial Public Class ZaiKessanshoKabunushiData
             End Set
         End Property
         
-        Public Property ShihonJunbikin() As String
+        Public Property ShihonJunbikin() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKessanshoKabunushi.ShihonJunbikinColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiKessanshoKabunushi.ShihonJunbikinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKessanshoKabunushi' にある列 'ShihonJunbikin' の値は DBNull です。", e)
                 End Try
@@ -921,10 +921,10 @@ Partial Public Class ZaiKessanshoKabunushiData
             End Set
         End Property
         
-        Public Property SonotaShihonjoyokin() As String
+        Public Property SonotaShihonjoyokin() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKessanshoKabunushi.SonotaShihonjoyokinColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiKessanshoKabunushi.SonotaShihonjoyokinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKessanshoKabunushi' にある列 'SonotaShihonjoyokin' の値は DBNull です。", e)
                 End Try
@@ -945,10 +945,10 @@ Partial Public Class ZaiKessanshoKabunushiData
             End Set
         End Property
         
-        Public Property ShihonjoyokinGokei() As String
+        Public Property ShihonjoyokinGokei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKessanshoKabunushi.ShihonjoyokinGokeiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiKessanshoKabunushi.ShihonjoyokinGokeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKessanshoKabunushi' にある列 'ShihonjoyokinGokei' の値は DBNull です。", e)
                 End Try
@@ -969,10 +969,10 @@ Partial Public Class ZaiKessanshoKabunushiData
             End Set
         End Property
         
-        Public Property RiekiJunbikin() As String
+        Public Property RiekiJunbikin() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKessanshoKabunushi.RiekiJunbikinColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiKessanshoKabunushi.RiekiJunbikinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKessanshoKabunushi' にある列 'RiekiJunbikin' の値は DBNull です。", e)
                 End Try
@@ -993,10 +993,10 @@ Partial Public Class ZaiKessanshoKabunushiData
             End Set
         End Property
         
-        Public Property Tsumitatekin1() As String
+        Public Property Tsumitatekin1() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKessanshoKabunushi.Tsumitatekin1Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiKessanshoKabunushi.Tsumitatekin1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKessanshoKabunushi' にある列 'Tsumitatekin1' の値は DBNull です。", e)
                 End Try
@@ -1017,10 +1017,10 @@ Partial Public Class ZaiKessanshoKabunushiData
             End Set
         End Property
         
-        Public Property Tsumitatekin2() As String
+        Public Property Tsumitatekin2() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKessanshoKabunushi.Tsumitatekin2Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiKessanshoKabunushi.Tsumitatekin2Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKessanshoKabunushi' にある列 'Tsumitatekin2' の値は DBNull です。", e)
                 End Try
@@ -1041,10 +1041,10 @@ Partial Public Class ZaiKessanshoKabunushiData
             End Set
         End Property
         
-        Public Property KurinobeRiekiJoyokin() As String
+        Public Property KurinobeRiekiJoyokin() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKessanshoKabunushi.KurinobeRiekiJoyokinColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiKessanshoKabunushi.KurinobeRiekiJoyokinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKessanshoKabunushi' にある列 'KurinobeRiekiJoyokin' の値は DBNull です。", e)
                 End Try
@@ -1065,10 +1065,10 @@ Partial Public Class ZaiKessanshoKabunushiData
             End Set
         End Property
         
-        Public Property RiekiJoyokinGokei() As String
+        Public Property RiekiJoyokinGokei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKessanshoKabunushi.RiekiJoyokinGokeiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiKessanshoKabunushi.RiekiJoyokinGokeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKessanshoKabunushi' にある列 'RiekiJoyokinGokei' の値は DBNull です。", e)
                 End Try
@@ -1089,10 +1089,10 @@ Partial Public Class ZaiKessanshoKabunushiData
             End Set
         End Property
         
-        Public Property JikoKabusiki() As String
+        Public Property JikoKabusiki() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKessanshoKabunushi.JikoKabusikiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiKessanshoKabunushi.JikoKabusikiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKessanshoKabunushi' にある列 'JikoKabusiki' の値は DBNull です。", e)
                 End Try
@@ -1113,10 +1113,10 @@ Partial Public Class ZaiKessanshoKabunushiData
             End Set
         End Property
         
-        Public Property KabunushiShihonGokei() As String
+        Public Property KabunushiShihonGokei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKessanshoKabunushi.KabunushiShihonGokeiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiKessanshoKabunushi.KabunushiShihonGokeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKessanshoKabunushi' にある列 'KabunushiShihonGokei' の値は DBNull です。", e)
                 End Try
@@ -1137,10 +1137,10 @@ Partial Public Class ZaiKessanshoKabunushiData
             End Set
         End Property
         
-        Public Property SonotaYukashokenHyokasagakukin() As String
+        Public Property SonotaYukashokenHyokasagakukin() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKessanshoKabunushi.SonotaYukashokenHyokasagakukinColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiKessanshoKabunushi.SonotaYukashokenHyokasagakukinColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKessanshoKabunushi' にある列 'SonotaYukashokenHyokasagakukin' の値は DBNull です。", e)
                 End Try
@@ -1161,10 +1161,10 @@ Partial Public Class ZaiKessanshoKabunushiData
             End Set
         End Property
         
-        Public Property KurinobeHedgeSonneki() As String
+        Public Property KurinobeHedgeSonneki() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKessanshoKabunushi.KurinobeHedgeSonnekiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiKessanshoKabunushi.KurinobeHedgeSonnekiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKessanshoKabunushi' にある列 'KurinobeHedgeSonneki' の値は DBNull です。", e)
                 End Try
@@ -1185,10 +1185,10 @@ Partial Public Class ZaiKessanshoKabunushiData
             End Set
         End Property
         
-        Public Property HyokaKansanSagakutoGokei() As String
+        Public Property HyokaKansanSagakutoGokei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKessanshoKabunushi.HyokaKansanSagakutoGokeiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiKessanshoKabunushi.HyokaKansanSagakutoGokeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKessanshoKabunushi' にある列 'HyokaKansanSagakutoGokei' の値は DBNull です。", e)
                 End Try
@@ -1209,10 +1209,10 @@ Partial Public Class ZaiKessanshoKabunushiData
             End Set
         End Property
         
-        Public Property ShinkabuYoyakuken() As String
+        Public Property ShinkabuYoyakuken() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKessanshoKabunushi.ShinkabuYoyakukenColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiKessanshoKabunushi.ShinkabuYoyakukenColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKessanshoKabunushi' にある列 'ShinkabuYoyakuken' の値は DBNull です。", e)
                 End Try
@@ -1233,10 +1233,10 @@ Partial Public Class ZaiKessanshoKabunushiData
             End Set
         End Property
         
-        Public Property JunShisanGokei() As String
+        Public Property JunShisanGokei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiKessanshoKabunushi.JunShisanGokeiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiKessanshoKabunushi.JunShisanGokeiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiKessanshoKabunushi' にある列 'JunShisanGokei' の値は DBNull です。", e)
                 End Try

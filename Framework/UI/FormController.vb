@@ -196,27 +196,11 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         End Function
 
         ''' <summary>
-        ''' 画面ID の画面を開き、呼び出し元の画面と入れ替えます(呼び出し元は閉じます)。
-        ''' 新しい画面は呼び出し元の親画面の子になります。
+        ''' 画面ID の画面を呼び出し元の画面の位置に開きます。呼び出し元は残り、新しい画面の親画面として
+        ''' 閉じたときに ChildFormClosed を受けます(呼び出し元は ChildFormClosed や FindParentForm で戻りを受けます)。
         ''' </summary>
         Public Function OpenReplace(ByVal formID As String, ByVal current As Form, ByVal holder As DataHolder) As Boolean
-            Dim currentBase As FormBase = TryCast(current, FormBase)
-            Dim node As FormNode = If(currentBase Is Nothing, Nothing, FindNode(currentBase))
-            ' 入れ替え対象がメニュー(最上位の画面)の場合はメニューの子として開きます
-            If node Is Nothing OrElse node Is m_RootNode OrElse node.Parent Is Nothing Then
-                Return Open(formID, current, holder)
-            End If
-            Dim parentForm As FormBase = node.Parent.Form
-            Dim child As FormBase = ShowForm(formID, parentForm, holder)
-            If child Is Nothing Then Return False
-            If current IsNot Nothing Then
-                child.Location = current.Location
-                ' 入れ替えでは親画面へ ChildFormClosed を通知しません
-                node.Parent.Children.Remove(node)
-                node.Parent = Nothing
-                current.Close()
-            End If
-            Return True
+            Return Open(formID, current, holder)
         End Function
 
         ''' <summary>画面をモーダルで開きます</summary>

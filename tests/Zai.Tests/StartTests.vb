@@ -36,6 +36,12 @@ Public Class StartTests
                          Finally
                              watch.Stop()
                              menu.Close()
+                             ' As MenuJobTests.MenuThread.CloseMenu: a menu that still counts a screen of the client as open
+                             ' (an earlier test's) only hides itself and keeps its lock, which a later start would find.
+                             If Not menu.IsDisposed Then
+                                 menu.ReleaseExclusion()
+                                 menu.Dispose()
+                             End If
                          End Try
                      End Sub)
     End Sub

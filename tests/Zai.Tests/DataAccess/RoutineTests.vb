@@ -13,7 +13,7 @@ Imports Jalnorex.Ixvorio.Zai.Sw.DataAccess
 ''' <summary>
 ''' The stored procedures and functions of db/routines.sql, through the DACs that call them, on vouchers each test
 ''' writes with ZaiShiwakeDenpyoDac: the seeded client (NaibuID 1, fiscal year 2026-04 .. 2027-03, accounts 1 cash,
-''' 5 sales with taxable sales 10 at rate 1 (10%), 6 purchases with taxable purchases 40) where a routine needs its
+''' 5 sales with taxable sales 10 at rate 5 (10%), 6 purchases with taxable purchases 40) where a routine needs its
 ''' accounts, each test in a month of its own; NaibuID 921 for the journal counts.
 ''' </summary>
 <Collection("Database")>
@@ -49,8 +49,8 @@ Public Class RoutineTests
         row.KashiKamokuNaibuID = kashi
         row.KariKazeiKbn = kariKazei
         row.KashiKazeiKbn = kashiKazei
-        row.KariZeiritsuKbn = If(kariKazei = 0, "0", "1")
-        row.KashiZeiritsuKbn = If(kashiKazei = 0, "0", "1")
+        row.KariZeiritsuKbn = If(kariKazei = 0, "0", "5")
+        row.KashiZeiritsuKbn = If(kashiKazei = 0, "0", "5")
         row.KariInputKbn = "0"
         row.KashiInputKbn = "0"
         row.Kingaku = kingaku
@@ -84,13 +84,13 @@ Public Class RoutineTests
 
     <Fact>
     Public Sub ShohizeiDenpyoShukeiTotalsTheTaxOfTheMonthsLeavingOutTheErrorVouchers()
-        ' Month 11 (February 2027): a sale of 1,100 with its tax, a returned sale of 110 and a sale set aside as an error.
+        ' February 2027 (month 2, as the screens pass it): a sale of 1,100 with its tax, a returned sale of 110 and a sale set aside as an error.
         Voucher(1, New Date(2027, 2, 3), 1, 5, 1100, kashiKazei:=10)
         Voucher(1, New Date(2027, 2, 4), 5, 1, 110, kariKazei:=10)
         Dim errorSerial As Integer = Voucher(1, New Date(2027, 2, 5), 1, 5, 5500, kashiKazei:=10)
         Call New ZaiShiwakeDenpyoDac().UpdateShiwakeZeigaku(JimushoID, 1)
 
-        Dim result = DirectCast(New ZaiShShohizeiCalcLogicDac().GetShohizeiDenpyoShukei(Context(), 11, 11, errorSerial.ToString()), CZaiTotalShohizeiDenpyoKekkaInfoData)
+        Dim result = DirectCast(New ZaiShShohizeiCalcLogicDac().GetShohizeiDenpyoShukei(Context(), 2, 2, errorSerial.ToString()), CZaiTotalShohizeiDenpyoKekkaInfoData)
 
         Dim sales = result.C_ZaiTotalShohizeiDenpyoKekkaInfo.Single(Function(r) r.KazeiKbn = 10)
         Assert.Equal({990D, 900D, 90D}, {sales.ZeikomiKingaku, sales.ZeinukiKingaku, sales.ZeigakuKingaku})

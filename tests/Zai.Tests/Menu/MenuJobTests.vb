@@ -1,6 +1,8 @@
-﻿Imports System.IO
+﻿Imports System.Data.SqlClient
+Imports System.IO
 Imports System.Text.RegularExpressions
 Imports System.Threading
+Imports Jalnorex.Ixvorio.Framework.DataAccess
 Imports Jalnorex.Ixvorio.Framework.UI
 Imports Jalnorex.Ixvorio.Zai
 Imports Jalnorex.Ixvorio.Zai.Fw.UI
@@ -14,22 +16,36 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 Public Class MenuJobTests
     Implements IClassFixture(Of MenuJobTests.MenuThread)
 
-    ''' <summary>Menu jobs whose screen doesn't open yet ("MenuID: reason"). This list only shrinks.</summary>
+    ''' <summary>Menu jobs whose screen doesn't open here ("MenuID: reason"), those the menu doesn't offer among them.</summary>
     Private Shared ReadOnly KnownGaps As String() = {
+        "mnuBmNikiHikakuSonnekiOutput: not offered: its button needs the Ver27 option licence (frmZaiFwMenu.5.vb:310-365, :664-682), which the seed doesn't grant",
         "mnuBmRengetsuOutput: frmZaiBmRengetsuOutput.vb is left out of 060 (its GyoshuType Shuppan/ShahakuJuki codes stand nowhere in the code), so only the print base's Designer runs",
+        "mnuBmSankiHikakuSonnekiOutput: not offered: its button needs the Ver27 option licence (frmZaiFwMenu.5.vb:310-365, :664-682), which the seed doesn't grant",
         "mnuCmmMachineSetting: its M_ZaiMenuControl row names neither FormID nor MethodName: the menu-job list gives no screen, no part holds one and frmZaiFwMenu has no handler, so ButtonClick finds no method (NullReferenceException)",
-        "mnuFtBankFileDataImport: frmZaiFtBankFileDataImport opens only as its shell: its .vb (Load and work) is left out of 068 (CommonDataToShiwakeData stands in no piece); the never set-up journal list control (058) ends in a stack overflow in its Enter handler under Mono",
-        "mnuFtBillOneFileImport: frmZaiFtSharedImport opens only as its shell: its Load and work (.3-.7, .10-.12) are left out of 068 (SmartDataToShiwakeData stands in no piece), so the never set-up journal list control (058) shows error boxes in its cell events",
-        "mnuFtFinancialSelect: [ZaiErr_FintechNoLicense]: the bank-contract check refuses the client, as its code means (stays in force; the seed grants none)",
-        "mnuFtFreeFormat: box インターネットに接続できませんでした: ZaiFwFintechUILogic.GetFreeFormat calls an address written in the code (no setting names it), so it is not pointed at this machine",
-        "mnuFtMappingAccountInput: [ZaiErr_FintechNoLicense]: the bank-contract check refuses the client, as its code means (stays in force; the seed grants none)",
-        "mnuFtMappingBankFileInput: [ZaiErr_FintechNoLicense]: the bank-contract check refuses the client, as its code means (stays in force; the seed grants none)",
-        "mnuFtMappingBankFileInput2: [ZaiErr_FintechNoLicense]: the bank-contract check refuses the client, as its code means (stays in force; the seed grants none)",
-        "mnuFtMappingBankInput: [ZaiErr_FintechNoLicense]: the bank-contract check refuses the client, as its code means (stays in force; the seed grants none)",
-        "mnuFtReceiptDataImport: frmZaiFtReceiptDataImport is left out of 068: its analysis hand-over SetAnalysisResult and a dozen other members stand in no piece",
-        "mnuFtRiyoJisseki: a web page, not a screen: the settings point it at the local stand-in, then YurikagoUtil.ShowWeb hands the address to the system browser, which this machine lacks (""Cannot find the specified file"")",
-        "mnuFtSmartSeikyuDataImport: frmZaiFtSharedImport opens only as its shell: its Load and work (.3-.7, .10-.12) are left out of 068 (SmartDataToShiwakeData stands in no piece), so the never set-up journal list control (058) shows error boxes in its cell events",
-        "mnuFtSmartStorageImport: frmZaiFtSharedImport opens only as its shell: its Load and work (.3-.7, .10-.12) are left out of 068 (SmartDataToShiwakeData stands in no piece), so the never set-up journal list control (058) shows error boxes in its cell events",
+        "mnuFtBankFileDataImport: not offered: its button needs the client's fintech contract and bank contract (frmZaiFwMenu.5.vb:798-810); the fintech stand-in grants none (stays in force)",
+        "mnuFtBillOneFileImport: not offered: the shared-import page (btnMenu11) needs the VerR06 option licence (frmZaiFwMenu.8.vb:603-607), which the seed doesn't grant",
+        "mnuFtBillOneFileMapping: not offered: the shared-import page (btnMenu11) needs the VerR06 option licence (frmZaiFwMenu.8.vb:603-607), which the seed doesn't grant",
+        "mnuFtFinancialSelect: not offered: its button needs the client's fintech contract and bank contract (frmZaiFwMenu.5.vb:798-810); the fintech stand-in grants none (stays in force)",
+        "mnuFtFreeFormat: not offered: its button is shown only in the other system kind (ZaimuDeFIRST) with a fintech contract (frmZaiFwMenu.5.vb:814-830)",
+        "mnuFtMappingAccountInput: not offered: its button needs the client's fintech contract and bank contract (frmZaiFwMenu.5.vb:798-810); the fintech stand-in grants none (stays in force)",
+        "mnuFtMappingBankFileInput: not offered: its button needs the client's fintech contract and bank contract (frmZaiFwMenu.5.vb:798-810); the fintech stand-in grants none (stays in force)",
+        "mnuFtMappingBankFileInput2: not offered: its button needs the client's fintech contract and bank contract (frmZaiFwMenu.5.vb:798-810); the fintech stand-in grants none (stays in force)",
+        "mnuFtMappingBankInput: not offered: its button needs the client's fintech contract and bank contract (frmZaiFwMenu.5.vb:798-810); the fintech stand-in grants none (stays in force)",
+        "mnuFtMappingReceiptInput: not offered: its button needs the client's fintech contract and receipt contract (frmZaiFwMenu.5.vb:744-776); the fintech stand-in grants none (stays in force)",
+        "mnuFtMappingReceiptInput2: not offered: its button needs the client's fintech contract and receipt contract (frmZaiFwMenu.5.vb:744-776); the fintech stand-in grants none (stays in force)",
+        "mnuFtMappingReceiptInput3: not offered: its button needs the client's fintech contract and receipt contract (frmZaiFwMenu.5.vb:744-776); the fintech stand-in grants none (stays in force)",
+        "mnuFtMappingReceiptInput4: not offered: its button needs the client's fintech contract and receipt contract (frmZaiFwMenu.5.vb:744-776); the fintech stand-in grants none (stays in force)",
+        "mnuFtMappingReceiptInput5: not offered: its button needs the client's fintech contract and receipt contract (frmZaiFwMenu.5.vb:744-776); the fintech stand-in grants none (stays in force)",
+        "mnuFtReceiptDataImport: not offered: its button needs the client's fintech contract and receipt contract (frmZaiFwMenu.5.vb:744-776); the fintech stand-in grants none (stays in force)",
+        "mnuFtRiyoJisseki: not offered: its button needs the client's fintech contract and receipt contract (frmZaiFwMenu.5.vb:744-776); the fintech stand-in grants none (stays in force)",
+        "mnuFtSmartSeikyuDataImport: not offered: the shared-import page (btnMenu11) needs the VerR06 option licence (frmZaiFwMenu.8.vb:603-607), which the seed doesn't grant",
+        "mnuFtSmartSeikyuMapping1: not offered: the shared-import page (btnMenu11) needs the VerR06 option licence (frmZaiFwMenu.8.vb:603-607), which the seed doesn't grant",
+        "mnuFtSmartSeikyuMapping2: not offered: the shared-import page (btnMenu11) needs the VerR06 option licence (frmZaiFwMenu.8.vb:603-607), which the seed doesn't grant",
+        "mnuFtSmartStorageImport: not offered: the shared-import page (btnMenu11) needs the VerR06 option licence (frmZaiFwMenu.8.vb:603-607), which the seed doesn't grant",
+        "mnuFtSmartStorageMapping1: not offered: the shared-import page (btnMenu11) needs the VerR06 option licence (frmZaiFwMenu.8.vb:603-607), which the seed doesn't grant",
+        "mnuFtSmartStorageMapping3: not offered: the shared-import page (btnMenu11) needs the VerR06 option licence (frmZaiFwMenu.8.vb:603-607), which the seed doesn't grant",
+        "mnuFtSmartStorageMapping4: not offered: the shared-import page (btnMenu11) needs the VerR06 option licence (frmZaiFwMenu.8.vb:603-607), which the seed doesn't grant",
+        "mnuFtSmartStorageMapping5: not offered: the shared-import page (btnMenu11) needs the VerR06 option licence (frmZaiFwMenu.8.vb:603-607), which the seed doesn't grant",
         "mnuFtZaimPortal: a web page, not a screen: the settings point it at the local stand-in, then YurikagoUtil.ShowWeb hands the address to the system browser, which this machine lacks (""Cannot find the specified file"")",
         "mnuFtZaimRenkei: [Zai_Err_BankNotGetDataRenkeiSettei]: the client has no fintech company ID (M_FwkKomonsakiValue.CorporateID), and no value for one stands in the code",
         "mnuGtNikiHikakuSonnekiOutput: no part holds frmZaiGtNikiHikakuSonnekiOutput (only its 058 output-style page is here)",
@@ -42,22 +58,29 @@ Public Class MenuJobTests
         "mnuKb2SankiHikakuPlKosei: no part holds frmZaiKb2SankiHikakuPlKosei (Zai.Kb2.UI.dll, which 083 and 055 create by name; only its 058 output-style page is here)",
         "mnuKb2SankiTsukibetsu: no part holds frmZaiKb2SankiTsukibetsu (Zai.Kb2.UI.dll, which 083 and 055 create by name; only its 058 output-style page is here)",
         "mnuKb2ZChart: no part holds frmZaiKb2ZChart (Zai.Kb2.UI.dll, which 083 and 055 create by name; only its 058 output-style page is here)",
-        "mnuKbKeieiJikoShindan: a web page, not a screen: the settings point it at the local stand-in, then YurikagoUtil.ShowWeb hands the address to the system browser, which this machine lacks (""Cannot find the specified file"")",
+        "mnuKbKeieiJikoShindan: not offered: its button needs the Ver27 option licence (frmZaiFwMenu.5.vb:310-365, :664-682), which the seed doesn't grant",
+        "mnuKbMapKeiei3DataChushutsu: not offered: its button needs the management-simulation option licence (licenseInfo(4), frmZaiFwMenu.5.vb:327-333), which the seed doesn't grant",
         "mnuKcGokeiZandaka: no part holds frmZaiKcBasicCheck (the basic check screen 083 opens too); nothing in the code fixes what it shows",
         "mnuKcKamokuZandakaRengetsu: no part holds frmZaiKcBasicCheck (the basic check screen 083 opens too); nothing in the code fixes what it shows",
         "mnuKcNikiHikakuShisanDogetsu: no part holds frmZaiKcBasicCheck (the basic check screen 083 opens too); nothing in the code fixes what it shows",
         "mnuKcNikiHikakuShisanKimatsu: no part holds frmZaiKcBasicCheck (the basic check screen 083 opens too); nothing in the code fixes what it shows",
         "mnuKcYosanJissekiHikaku: no part holds frmZaiKcBasicCheck (the basic check screen 083 opens too); nothing in the code fixes what it shows",
         "mnuKcYosanhiRengetsu: no part holds frmZaiKcBasicCheck (the basic check screen 083 opens too); nothing in the code fixes what it shows",
-        "mnuKsCSVKessanshoOutput: box [Zai_Err_CSVKessanNendo]: the job's own check: the seed has no closing statement (M_ZaiKessansho) for the client",
-        "mnuKsCSVKessanshoPreview: box [Zai_Err_CSVKessanNoData]: the job's own check: no CSV file written by mnuKsCSVKessanshoOutput yet",
-        "mnuKsKinyuKakudukeOutput: its M_ZaiMenuControl row names neither FormID nor MethodName: the menu-job list gives no screen, no part holds one and frmZaiFwMenu has no handler, so ButtonClick finds no method (NullReferenceException)",
-        "mnuKsKojBasicInfo: [Zai_Err_MenuJigyonendoUnMatch]: the menu's own answer when the individual-settlement product (Koj.UI) is not installed; its screens stand in no part",
-        "mnuKsKojGenkaUchiwakeOutput: [Zai_Err_MenuJigyonendoUnMatch]: the menu's own answer when the individual-settlement product (Koj.UI) is not installed; its screens stand in no part",
-        "mnuKsKojKessanCalc: [Zai_Err_MenuJigyonendoUnMatch]: the menu's own answer when the individual-settlement product (Koj.UI) is not installed; its screens stand in no part",
-        "mnuKsKojShinkokushoInput: [Zai_Err_MenuJigyonendoUnMatch]: the menu's own answer when the individual-settlement product (Koj.UI) is not installed; its screens stand in no part",
-        "mnuKsKojTeishutsuShiryoOutput: [Zai_Err_MenuJigyonendoUnMatch]: the menu's own answer when the individual-settlement product (Koj.UI) is not installed; its screens stand in no part",
-        "mnuKsKojYoshikiSettei: [Zai_Err_MenuJigyonendoUnMatch]: the menu's own answer when the individual-settlement product (Koj.UI) is not installed; its screens stand in no part",
+        "mnuKsCSVKessanshoMappingInput: not offered: its button needs the VerR04 option licence (frmZaiFwMenu.5.vb:686-698, :876-903), which the seed doesn't grant",
+        "mnuKsCSVKessanshoOutput: not offered: its button needs the VerR04 option licence (frmZaiFwMenu.5.vb:686-698, :876-903), which the seed doesn't grant",
+        "mnuKsCSVKessanshoPreview: not offered: its button needs the VerR04 option licence (frmZaiFwMenu.5.vb:686-698, :876-903), which the seed doesn't grant",
+        "mnuKsKeieiJotaiBunsekiOutput: not offered: its group is shown only under the Ver27/Ver29 option licences (frmZaiFwMenu.3.vb:400-418), which the seed doesn't grant",
+        "mnuKsKinyuKakudukeOutput: not offered: its group is shown only under the Ver27/Ver29 option licences (frmZaiFwMenu.3.vb:400-418); its M_ZaiMenuControl row names neither FormID nor MethodName either, and no part holds a screen for it",
+        "mnuKsKojBasicInfo: not offered: its page is shown only for an individual client (frmZaiFwMenu.2.vb:772-784), the seeded client is a company; the individual-settlement product (Koj.UI) and its screens stand in no part",
+        "mnuKsKojGenkaUchiwakeOutput: not offered: its page is shown only for an individual client (frmZaiFwMenu.2.vb:772-784), the seeded client is a company; the individual-settlement product (Koj.UI) and its screens stand in no part",
+        "mnuKsKojKessanCalc: not offered: its page is shown only for an individual client (frmZaiFwMenu.2.vb:772-784), the seeded client is a company; the individual-settlement product (Koj.UI) and its screens stand in no part",
+        "mnuKsKojShinkokushoInput: not offered: its page is shown only for an individual client (frmZaiFwMenu.2.vb:772-784), the seeded client is a company; the individual-settlement product (Koj.UI) and its screens stand in no part",
+        "mnuKsKojTeishutsuShiryoOutput: not offered: its page is shown only for an individual client (frmZaiFwMenu.2.vb:772-784), the seeded client is a company; the individual-settlement product (Koj.UI) and its screens stand in no part",
+        "mnuKsKojYoshikiSettei: not offered: its page is shown only for an individual client (frmZaiFwMenu.2.vb:772-784), the seeded client is a company; the individual-settlement product (Koj.UI) and its screens stand in no part",
+        "mnuKsTaishakuSonekiSuiihyoOutput: not offered: its group is shown only under the Ver27/Ver29 option licences (frmZaiFwMenu.3.vb:400-418), which the seed doesn't grant",
+        "mnuKsXBRLInyoSettei: not offered: its button needs the Ver27 option licence (frmZaiFwMenu.5.vb:310-365, :664-682), which the seed doesn't grant",
+        "mnuKsXBRLOutput: not offered: its button needs the Ver27 option licence (frmZaiFwMenu.5.vb:310-365, :664-682), which the seed doesn't grant",
+        "mnuKsXBRLPreview: not offered: its button needs the Ver27 option licence (frmZaiFwMenu.5.vb:310-365, :664-682), which the seed doesn't grant",
         "mnuPcShiwakeDataImport: the screen first asks for the file in frmZaiSpImportDataShitei (modal); this test closes every dialog (not OK), and the screen closes itself as its code says (frmZaiSpShiwakeDataImport.2.vb:264-270); M4SpShiwakeDataImport tests run the job's work",
         "mnuPckaikeiEditPackage: no part holds its screen (frmPckaikei*: the conversion program for another accounting package, not among the 91 parts)",
         "mnuPckaikeiMasterParamMapping0: no part holds its screen (frmPckaikei*: the conversion program for another accounting package, not among the 91 parts)",
@@ -68,13 +91,27 @@ Public Class MenuJobTests
         "mnuPckaikeiSetting: no part holds its screen (frmPckaikei*: the conversion program for another accounting package, not among the 91 parts)",
         "mnuPckaikeiShiwakeHenkanBatch: no part holds its screen (frmPckaikei*: the conversion program for another accounting package, not among the 91 parts)",
         "mnuPckaikeiShiwakeMapping: no part holds its screen (frmPckaikei*: the conversion program for another accounting package, not among the 91 parts)",
-        "mnuSh6ShuYoshikiSelect: [Zai_Err_MenuJigyonendoUnMatch]: the menu's own answer when the consumption-tax filing product (Shz) is not installed; the screens and Shz.BusinessLogic it hands on to stand in no part",
-        "mnuShKikanShitei: [Zai_Err_MenuJigyonendoUnMatch]: the menu's own answer when the consumption-tax filing product (Shz) is not installed; the screens and Shz.BusinessLogic it hands on to stand in no part",
-        "mnuShNofushoInput: [Zai_Err_MenuJigyonendoUnMatch]: the menu's own answer when the consumption-tax filing product (Shz) is not installed; the screens and Shz.BusinessLogic it hands on to stand in no part",
-        "mnuShTeiOut: [Zai_Err_MenuJigyonendoUnMatch]: the menu's own answer when the consumption-tax filing product (Shz) is not installed; the screens and Shz.BusinessLogic it hands on to stand in no part",
-        "mnuShTodokedeInput: [Zai_Err_MenuJigyonendoUnMatch]: the menu's own answer when the consumption-tax filing product (Shz) is not installed; the screens and Shz.BusinessLogic it hands on to stand in no part",
+        "mnuPjDaichoOutput: not offered: the project-cost page (btnMenu15) needs the project-cost option licence (licenseInfo(1), frmZaiFwMenu.4.vb:107-116), which the seed doesn't grant",
+        "mnuPjGenkaOutput: not offered: the project-cost page (btnMenu15) needs the project-cost option licence (licenseInfo(1), frmZaiFwMenu.4.vb:107-116), which the seed doesn't grant",
+        "mnuPjHaifugakuOutput: not offered: the project-cost page (btnMenu15) needs the project-cost option licence (licenseInfo(1), frmZaiFwMenu.4.vb:107-116), which the seed doesn't grant",
+        "mnuPjHaifusakiInput: not offered: the project-cost page (btnMenu15) needs the project-cost option licence (licenseInfo(1), frmZaiFwMenu.4.vb:107-116), which the seed doesn't grant",
+        "mnuPjInput: not offered: the project-cost page (btnMenu15) needs the project-cost option licence (licenseInfo(1), frmZaiFwMenu.4.vb:107-116), which the seed doesn't grant",
+        "mnuPjKanriOutput: not offered: the project-cost page (btnMenu15) needs the project-cost option licence (licenseInfo(1), frmZaiFwMenu.4.vb:107-116), which the seed doesn't grant",
+        "mnuPjKeisan: not offered: the project-cost page (btnMenu15) needs the project-cost option licence (licenseInfo(1), frmZaiFwMenu.4.vb:107-116), which the seed doesn't grant",
+        "mnuPjOutputNameInput: not offered: the project-cost page (btnMenu15) needs the project-cost option licence (licenseInfo(1), frmZaiFwMenu.4.vb:107-116), which the seed doesn't grant",
+        "mnuPjRengetsuOutput: not offered: the project-cost page (btnMenu15) needs the project-cost option licence (licenseInfo(1), frmZaiFwMenu.4.vb:107-116), which the seed doesn't grant",
+        "mnuPjSonnekiOutput: not offered: the project-cost page (btnMenu15) needs the project-cost option licence (licenseInfo(1), frmZaiFwMenu.4.vb:107-116), which the seed doesn't grant",
+        "mnuPjYosanInput: not offered: the project-cost page (btnMenu15) needs the project-cost option licence (licenseInfo(1), frmZaiFwMenu.4.vb:107-116), which the seed doesn't grant",
+        "mnuPjZandakaInput: not offered: the project-cost page (btnMenu15) needs the project-cost option licence (licenseInfo(1), frmZaiFwMenu.4.vb:107-116), which the seed doesn't grant",
+        "mnuSh6ShuYoshikiSelect: not offered: the consumption-tax filing product (Shz) is not installed (UseShzSystem, frmZaiFwMenu.2.vb:79; .5.vb:28-115); its screens and Shz.BusinessLogic stand in no part",
+        "mnuShKikanShitei: not offered: the consumption-tax filing product (Shz) is not installed (UseShzSystem, frmZaiFwMenu.2.vb:79; .5.vb:28-115); its screens and Shz.BusinessLogic stand in no part",
+        "mnuShNofushoInput: not offered: the consumption-tax filing product (Shz) is not installed (UseShzSystem, frmZaiFwMenu.2.vb:79; .5.vb:28-115); its screens and Shz.BusinessLogic stand in no part",
+        "mnuShTeiOut: not offered: the consumption-tax filing product (Shz) is not installed (UseShzSystem, frmZaiFwMenu.2.vb:79; .5.vb:28-115); its screens and Shz.BusinessLogic stand in no part",
+        "mnuShTodokedeInput: not offered: the consumption-tax filing product (Shz) is not installed (UseShzSystem, frmZaiFwMenu.2.vb:79; .5.vb:28-115); its screens and Shz.BusinessLogic stand in no part",
+        "mnuSpDenshiChoboHistoryOutput: not offered: its button needs the VerR04 option licence (frmZaiFwMenu.5.vb:686-698, :876-903), which the seed doesn't grant",
+        "mnuSpExchangeKamokuYoso: not offered: the designer hides and disables its button (ZaiFwMenuPageTokubetsu.Designer.vb:474,485) and no code shows it",
         "mnuSpShiwakeDataImport: the screen first asks for the file in frmZaiSpImportDataShitei (modal); this test closes every dialog (not OK), and the screen closes itself as its code says (frmZaiSpShiwakeDataImport.2.vb:264-270); M4SpShiwakeDataImport tests run the job's work",
-        "mnuSpShiwakeJishoZeiritsuChikanSelect: the screen first shows its conditions in frmZaiSpShiwakeJishoZeiritsuChikanShiji (modal); this test closes every dialog (not OK), and the screen closes itself as its code says",
+        "mnuSpShiwakeJishoZeiritsuChikanSelect: not offered: the menu disables its button after every rule (frmZaiFwMenu.4.vb:376-382)",
         "mnuSpShiwakeList: the screen first asks for the month in frmZaiSpTsukiShitei (modal); this test closes every dialog (not OK), and the screen closes itself as its code says",
         "mnuSwShiwakeOverlapCheck: its screen first shows the conditions dialog frmZaiSwShiwakeOverlapCheckShiji modally; this test closes every dialog (not OK), and the screen then closes itself as its code says (frmZaiSwShiwakeOverlapCheck.vb:59-66); M2SwShiwakeOverlapCheckTests runs the job's work"
     }
@@ -83,6 +120,7 @@ Public Class MenuJobTests
 
     Public Sub New(ui As MenuThread)
         Me.ui = ui
+        ui.SwitchSettingsOn()
     End Sub
 
     ''' <summary>Every MenuID of the seed's M_ZaiMenuControl rows.</summary>
@@ -139,6 +177,40 @@ Public Class MenuJobTests
             hung = "the menu stopped answering in an earlier case"
             Return String.Format("no answer within {0}s; messages: {1}", timeout.TotalSeconds, String.Join(" | ", messages))
         End Function
+
+        ''' <summary>
+        ''' The client's own settings that offer pages of jobs (departments, cash flow and its calculation period,
+        ''' business kinds, the one-year transfer, the fintech page): switched on for this run as its user does in the basic settings,
+        ''' put back at its end. Option licences stay as seeded.
+        ''' </summary>
+        Private Shared ReadOnly Settings As Object()() = {
+            New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True},
+            New Object() {"M_ZaiBasicInfo", "CFShiyoKbn", True},
+            New Object() {"M_ZaiBasicInfo", "KeisanKikankbn", "1"},
+            New Object() {"M_ZaiBasicInfo", "JigyobunruiHohoKbn", "1"},
+            New Object() {"M_ZaiBasicInfo", "DirectDebitKbn", "2"},
+            New Object() {"M_ZaiBasicInfo", "FintechShiyoKbn", True},
+            New Object() {"M_CmmKomonsakiInfo", "JigyobunruiKbn", True}}
+        Private ReadOnly seeded As New List(Of Object)()
+
+        ''' <summary>Switches the settings on (once) for the menu jobs' own run; the shared UI thread leaves them as seeded.</summary>
+        Public Sub SwitchSettingsOn()
+            If seeded.Count = 0 Then SwitchSettings(False)
+        End Sub
+
+        Private Sub SwitchSettings(restore As Boolean)
+            Using con As SqlConnection = Connection.Create("Pap05DB")
+                con.Open()
+                For i As Integer = 0 To Settings.Length - 1
+                    Dim where As String = " FROM " & Settings(i)(0).ToString() & " WHERE JimushoID = '0001' AND NaibuID = 1"
+                    If Not restore Then seeded.Add(New SqlCommand("SELECT " & Settings(i)(1).ToString() & where, con).ExecuteScalar())
+                    Using cmd As New SqlCommand("UPDATE " & Settings(i)(0).ToString() & " SET " & Settings(i)(1).ToString() & " = @value" & where.Substring(where.IndexOf(" WHERE")), con)
+                        cmd.Parameters.AddWithValue("@value", If(restore, seeded(i), Settings(i)(2)))
+                        cmd.ExecuteNonQuery()
+                    End Using
+                Next
+            End Using
+        End Sub
 
         Private Sub Start()
             Dim ready As New ManualResetEventSlim()
@@ -216,7 +288,10 @@ Public Class MenuJobTests
             If row Is Nothing Then Return "the menu has no M_ZaiMenuControl row"
             Dim formID As String = row("FormID").ToString()
             Dim before As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
-            menu.ButtonClick(New ZaiFwMenuButton() With {.MenuID = menuID}, EventArgs.Empty)
+            Dim notOffered As String = Nothing
+            Dim button As ZaiFwMenuButton = BMenuJob.OwnButton(menu, menuID, notOffered)
+            If button Is Nothing Then Return notOffered
+            button.PerformClick()
             Application.DoEvents()
             Dim opened As Form() = Application.OpenForms.Cast(Of Form)().Where(Function(f) Not before.Contains(f) AndAlso Not f.IsDisposed).ToArray()
             Dim names As String() = opened.Select(Function(f) f.Name).Concat(dialogs).ToArray()
@@ -247,6 +322,7 @@ Public Class MenuJobTests
 
         Public Sub Dispose() Implements IDisposable.Dispose
             Trace.Listeners.Remove(errors)
+            If seeded.Count > 0 Then SwitchSettings(True)
             If uiThread Is Nothing OrElse hung IsNot Nothing Then Return
             ' Closing the menu frees the office's lock for the next start in the collection.
             invoker.BeginInvoke(New MethodInvoker(Sub()

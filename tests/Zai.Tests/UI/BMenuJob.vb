@@ -4,8 +4,8 @@ Imports Jalnorex.Ixvorio.Framework.UI
 Imports Jalnorex.Ixvorio.Zai.Fw.UI
 
 ''' <summary>
-''' Runs a menu job as its user does, on the shared UI thread: starts the menu, presses the job's button
-''' (frmZaiFwMenu.ButtonClick with its MenuID), answers each modal dialog or message box the job shows through
+''' Runs a menu job as its user does, on the shared UI thread: starts the menu, presses the job's own button on
+''' its page (a button the menu's checks leave disabled or hidden is noted in Errors as not offered), answers each modal dialog or message box the job shows through
 ''' the given answer (a message box it leaves is answered Yes, or OK), hands the opened screen to the work (a press
 ''' that opens none is noted in Errors), then closes screen and menu (and so their locks).
 ''' </summary>
@@ -18,6 +18,8 @@ Friend Class BMenuJob
 
     Private ReadOnly answer As Func(Of Form, Boolean)
     Private ReadOnly answered As New Dictionary(Of Form, Date)()
+    Private menu As frmZaiFwMenu
+    Private ReadOnly screens As New List(Of Form)()
 
     ''' <param name="answer">Answers a modal form (dialog or message box); False leaves a box to the default answer.</param>
     Public Sub New(answer As Func(Of Form, Boolean))
@@ -40,31 +42,39 @@ Friend Class BMenuJob
                          AddHandler timer.Tick, AddressOf AnswerAll
                          AddHandler Application.Idle, AddressOf AnswerAll
                          timer.Start()
-                         Dim menu As frmZaiFwMenu = Program.CreateMenu()
-                         Dim opened As Form = Nothing
+                         menu = Program.CreateMenu()
                          Try
-                             menu.Show()
+                             Try
+                                 menu.Show()
+                             Catch ex As ObjectDisposedException When menu.IsDisposed
+                                 ' The menu's Load closed it (Show then touches the disposed form): noted below.
+                             End Try
                              Application.DoEvents()
+                             If menu.IsDisposed Then
+                                 Errors.Add("the menu closed while starting; messages: " & String.Join(" | ", Messages) & "; open forms: " &
+                                            String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.Name & If(f.Visible, "", " (hidden)"))))
+                                 Return
+                             End If
                              If started IsNot Nothing Then started()
-                             Dim before As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
-                             menu.ButtonClick(New ZaiFwMenuButton() With {.MenuID = menuID}, EventArgs.Empty)
-                             Application.DoEvents()
-                             opened = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) Not before.Contains(f) AndAlso Not f.IsDisposed AndAlso f.Visible)
+                             Dim opened As Form = Open(menuID)
                              If opened Is Nothing Then
-                                 Errors.Add(menuID & " opened no screen; messages: " & String.Join(" | ", Messages))
+                                 If Not Errors.Any(Function(x) x.StartsWith(menuID & " not offered")) Then Errors.Add(menuID & " opened no screen; messages: " & String.Join(" | ", Messages))
                              Else
                                  work(opened)
                              End If
                          Finally
-                             If opened IsNot Nothing AndAlso Not opened.IsDisposed Then opened.Close()
-                             Application.DoEvents()
-                             If opened IsNot Nothing AndAlso Not opened.IsDisposed Then
-                                 ' A screen that refused to close: its lock goes the way its own close releases it.
-                                 TryCast(opened, frmZaiFwFormBase)?.ReleaseExclusion()
-                                 opened.Dispose()
-                             End If
+                             For Each opened As Form In Enumerable.Reverse(screens)
+                                 If Not opened.IsDisposed Then opened.Close()
+                                 Application.DoEvents()
+                                 If Not opened.IsDisposed Then
+                                     ' A screen that refused to close: its lock goes the way its own close releases it.
+                                     TryCast(opened, frmZaiFwFormBase)?.ReleaseExclusion()
+                                     opened.Dispose()
+                                 End If
+                             Next
+                             screens.Clear()
                              ' As MenuJobTests.MenuThread.CloseMenu: a menu that still counts a screen as open only hides itself.
-                             menu.Close()
+                             If Not menu.IsDisposed Then menu.Close()
                              If Not menu.IsDisposed Then
                                  menu.ReleaseExclusion()
                                  menu.Dispose()
@@ -78,6 +88,59 @@ Friend Class BMenuJob
                          End Try
                      End Sub)
     End Sub
+
+    ''' <summary>
+    ''' Presses the MenuID's button on the menu Run started (the work may press one again, as its user does);
+    ''' returns the screen it opened (closed with the menu at the end), or Nothing if none stayed open.
+    ''' </summary>
+    Public Function Open(menuID As String) As Form
+        Dim before As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
+        Dim notOffered As String = Nothing
+        Dim button As ZaiFwMenuButton = OwnButton(menu, menuID, notOffered)
+        If button Is Nothing Then
+            Errors.Add(menuID & " " & notOffered)
+            Return Nothing
+        End If
+        button.PerformClick()
+        Application.DoEvents()
+        Dim opened As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) Not before.Contains(f) AndAlso Not f.IsDisposed AndAlso f.Visible)
+        If opened IsNot Nothing Then screens.Add(opened)
+        Return opened
+    End Function
+
+    ''' <summary>
+    ''' The MenuID's own button as its user finds it once the menu's checks, its fintech check thread included, have
+    ''' ended: each page button (btnMenuNN) shows its page, and the first button with the MenuID that is offered (its
+    ''' page button and itself visible and enabled) is returned; Nothing, with the reason in notOffered, when none is.
+    ''' </summary>
+    Friend Shared Function OwnButton(menu As frmZaiFwMenu, menuID As String, ByRef notOffered As String) As ZaiFwMenuButton
+        Dim check As FieldInfo = GetType(frmZaiFwMenu).GetField("thread", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim started As Date = Date.Now
+        Do
+            Application.DoEvents()
+            Dim t As Thread = DirectCast(check.GetValue(menu), Thread)
+            If t Is Nothing OrElse Not t.IsAlive Then Exit Do
+            Thread.Sleep(50)
+        Loop While (Date.Now - started).TotalSeconds < 60
+        notOffered = "not offered: no button on any page"
+        For n As Integer = 0 To 15
+            Dim pageButton As Control = menu.Controls.Find("btnMenu" & n, True).FirstOrDefault()
+            Dim show As MethodInfo = GetType(frmZaiFwMenu).GetMethod("btnMenu" & n & "_Click", BindingFlags.NonPublic Or BindingFlags.Instance)
+            If pageButton Is Nothing OrElse show Is Nothing Then Continue For
+            show.Invoke(menu, New Object() {pageButton, EventArgs.Empty})
+            Application.DoEvents()
+            For Each b As ZaiFwMenuButton In MenuButtons(menu.Controls.Find("pnlPage", True).Single()).Where(Function(x) x.MenuID = menuID)
+                If pageButton.Visible AndAlso pageButton.Enabled AndAlso b.Visible AndAlso b.Enabled Then Return b
+                notOffered = "not offered: " & If(Not pageButton.Enabled OrElse Not b.Enabled, "button disabled", "button hidden") &
+                             " (" & pageButton.Name & If(pageButton.Visible AndAlso pageButton.Enabled, "", " itself not offered") & ")"
+            Next
+        Next
+        Return Nothing
+    End Function
+
+    Private Shared Function MenuButtons(parent As Control) As IEnumerable(Of ZaiFwMenuButton)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) If(TypeOf c Is ZaiFwMenuButton, {DirectCast(c, ZaiFwMenuButton)}, MenuButtons(c)))
+    End Function
 
     ''' <summary>Presses a function key of the screen (on its function-key bar).</summary>
     Public Shared Sub Press(screen As Form, key As Integer)

@@ -1,10 +1,7 @@
-Imports System.Reflection
 Imports Jalnorex.Ixvorio.Framework.DataAccess
-Imports Jalnorex.Ixvorio.Framework.UI
 Imports Jalnorex.Ixvorio.Zai.Cf.UI.ServiceGateway
 Imports Jalnorex.Ixvorio.Zai.Fw.Data
 Imports Jalnorex.Ixvorio.Zai.Fw.DataAccess
-Imports Jalnorex.Ixvorio.Zai.Fw.UI
 
 ''' <summary>
 ''' The cash-flow account re-import (048 frmZaiCfKamokuSaiInyo, menu mnuCfKamokuSaiInyo): F10, its
@@ -14,8 +11,6 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' </summary>
 <Collection("Database")>
 Public Class CCfKamokuSaiInyoTests
-
-    Private ReadOnly ui As MenuJobTests.MenuThread = UiThread.Common
 
     <Fact>
     Public Sub F10ReplacesTheAccountsWithTheMasterAccounts()
@@ -34,37 +29,10 @@ Public Class CCfKamokuSaiInyoTests
             End Using
         End Using
         Try
-            Dim answer As New CYesToBoxes()
-            Dim failure As String = ui.Run(Function()
-                                               Dim menu As frmZaiFwMenu = Program.CreateMenu()
-                                               menu.Show()
-                                               Application.DoEvents()
-                                               Try
-                                                   ' The shared thread's watch answers No to a box it reaches first (the screen then closes
-                                                   ' itself, nothing done); the job is pressed again until the question got its Yes.
-                                                   Application.AddMessageFilter(answer)
-                                                   For attempt As Integer = 1 To 3
-                                                       menu.ButtonClick(New ZaiFwMenuButton() With {.MenuID = "mnuCfKamokuSaiInyo"}, EventArgs.Empty)
-                                                       Application.DoEvents()
-                                                       Dim frm As Form = Application.OpenForms.Cast(Of Form)().SingleOrDefault(Function(f) f.Name = "frmZaiCfKamokuSaiInyo" AndAlso f.Visible)
-                                                       If frm Is Nothing Then Return "the menu opened no screen"
-                                                       frm.GetType().GetMethod("uclBaseFunction_F10KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, Nothing)
-                                                       Application.DoEvents()
-                                                       If Not frm.IsDisposed Then frm.Close()
-                                                       Application.DoEvents()
-                                                       If answer.Asked.Any() Then Exit For
-                                                   Next
-                                               Finally
-                                                   Application.RemoveMessageFilter(answer)
-                                                   ui.CloseMenu()
-                                                   menu.Close()
-                                                   If Not menu.IsDisposed Then menu.ReleaseExclusion() : menu.Dispose()
-                                                   Application.DoEvents()
-                                               End Try
-                                               Return Nothing
-                                           End Function, TimeSpan.FromSeconds(90))
-            Assert.True(failure Is Nothing, failure)
-            Assert.True(answer.Asked.Any(), "F10 asked nothing")
+            Dim job As New BMenuJob(Function(f) False)
+            CCfCashFlowOn.Run("1", Sub() job.Run("mnuCfKamokuSaiInyo", Sub(frm) BMenuJob.Press(frm, 10)))
+            Assert.Empty(job.Errors)
+            Assert.True(job.Messages.Any(Function(m) m.Contains("Zai_Con_CfUpdateKamokuInfo")), "F10 asked nothing: " & String.Join(" | ", job.Messages))
 
             Dim after = New ZaiCfKamokuInputLogicGW().GetCFKamoku(context).M_ZaiCFKamoku
             Assert.Equal("再引用テスト", after.Single().CFKamokuName)

@@ -1,8 +1,5 @@
 Imports System.IO
-Imports System.Reflection
 Imports Jalnorex.Ixvorio.Framework.DataAccess
-Imports Jalnorex.Ixvorio.Framework.UI
-Imports Jalnorex.Ixvorio.Zai.Fw.UI
 
 ''' <summary>
 ''' The cash-flow statements (048 frmZaiCfKeisanshoOutput, mnuCfKeisanshoOutput, and the three-period one,
@@ -14,8 +11,6 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' </summary>
 <Collection("Database")>
 Public Class CCfKeisanshoOutputTests
-
-    Private ReadOnly ui As MenuJobTests.MenuThread = UiThread.Common
 
     Private Shared Sub Execute(ByVal sql As String, ByVal context As Jalnorex.Ixvorio.Framework.Data.UserContextData)
         Using con = Connection.Create("Pap05DB")
@@ -29,7 +24,7 @@ Public Class CCfKeisanshoOutputTests
     End Sub
 
     ''' <summary>Writes the linked balance, presses the menu button and F9 with Excel chosen, and returns the book written.</summary>
-    Private Function PrintWithLinkedBalance(ByVal menuID As String, ByVal formName As String, ByVal book As String) As String
+    Private Function PrintWithLinkedBalance(ByVal menuID As String, ByVal book As String) As String
         Dim context = Program.CreateMenu().UserContext
         Execute("INSERT INTO M_ZaiCFKanjoKamoku (JimushoID, NaibuID, KamokuNaibuID, KamokuCode, KamokuCodeChar, HyojiName, ShiyoKbn, HojoShiyoKbn) VALUES (@JimushoID, @NaibuID, 9397, 9397, N'9397', N'CF現金', N'1', 0)", context)
         Execute("INSERT INTO M_ZaiCFZaimuZandaka (JimushoID, NaibuID, KiKbn, Renban, ShikibetsuKamokuKbn, ShikibetsuKamokuNaibuID, TogetsuZandaka, ZengetsuZandaka, KariHasseiGaku, KashiHasseiGaku) VALUES (@JimushoID, @NaibuID, N'1', 1, N'1', 9397, 12345, 0, 12345, 0)", context)
@@ -38,33 +33,12 @@ Public Class CCfKeisanshoOutputTests
         Directory.CreateDirectory(dir)
         Dim before = Directory.GetFiles(dir)
         Try
-            Dim failure As String = ui.Run(Function()
-                                               Dim answer As New CYesToBoxes()
-                                               Dim menu As frmZaiFwMenu = Program.CreateMenu()
-                                               menu.Show()
-                                               Application.DoEvents()
-                                               Try
-                                                   menu.ButtonClick(New ZaiFwMenuButton() With {.MenuID = menuID}, EventArgs.Empty)
-                                                   Application.DoEvents()
-                                                   Dim frm As Form = Application.OpenForms.Cast(Of Form)().SingleOrDefault(Function(f) f.Name = formName AndAlso f.Visible)
-                                                   If frm Is Nothing Then Return "the menu opened no screen"
-                                                   DirectCast(frm.Controls.Find("optExcel", True)(0), RadioButton).Checked = True
-                                                   Application.AddMessageFilter(answer)
-                                                   frm.GetType().GetMethod(formName & "_F9KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, Nothing)
-                                                   Application.RemoveMessageFilter(answer)
-                                                   Application.DoEvents()
-                                                   frm.Close()
-                                                   Application.DoEvents()
-                                               Finally
-                                                   Application.RemoveMessageFilter(answer)
-                                                   ui.CloseMenu()
-                                                   menu.Close()
-                                                   If Not menu.IsDisposed Then menu.ReleaseExclusion() : menu.Dispose()
-                                                   Application.DoEvents()
-                                               End Try
-                                               Return Nothing
-                                           End Function, TimeSpan.FromSeconds(90))
-            Assert.True(failure Is Nothing, failure)
+            Dim job As New BMenuJob(Function(f) False)
+            CCfCashFlowOn.Run("1", Sub() job.Run(menuID, Sub(frm)
+                                                             DirectCast(frm.Controls.Find("optExcel", True)(0), RadioButton).Checked = True
+                                                             BMenuJob.Press(frm, 9)
+                                                         End Sub))
+            Assert.Empty(job.Errors)
         Finally
             Execute("DELETE FROM M_ZaiCFKamokuInyoSettei WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND ShikibetsuKamokuNaibuID = 9397", context)
             Execute("DELETE FROM M_ZaiCFZaimuZandaka WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND ShikibetsuKamokuNaibuID = 9397", context)
@@ -80,7 +54,7 @@ Public Class CCfKeisanshoOutputTests
     <Fact>
     Public Sub StatementWritesTheItemWithItsLinkedBalance()
         Using xls As New ExcelCreator.XlsCreator()
-            xls.ReadBook(PrintWithLinkedBalance("mnuCfKeisanshoOutput", "frmZaiCfKeisanshoOutput", "ZaiCfKeisanshoOutputEdit"))
+            xls.ReadBook(PrintWithLinkedBalance("mnuCfKeisanshoOutput", "ZaiCfKeisanshoOutputEdit"))
             Dim line As Integer = Enumerable.Range(6, 20).FirstOrDefault(Function(r) Convert.ToString(xls.Cell("E" & r).Value) = "2")
             Assert.True(line > 0, "the item is on no line")
             Assert.Equal(12345D, Convert.ToDecimal(xls.Cell("H" & line).Value))
@@ -91,7 +65,7 @@ Public Class CCfKeisanshoOutputTests
     <Fact>
     Public Sub ThreePeriodStatementWritesTheItemsCurrentPeriodAmount()
         Using xls As New ExcelCreator.XlsCreator()
-            xls.ReadBook(PrintWithLinkedBalance("mnuCf3kiHikakuCFKeisanshoOutput", "frmZaiCf3kiHikakuCFKeisanshoOutput", "ZaiCf3kiHikakuCFKeisanshoOutputEdit"))
+            xls.ReadBook(PrintWithLinkedBalance("mnuCf3kiHikakuCFKeisanshoOutput", "ZaiCf3kiHikakuCFKeisanshoOutputEdit"))
             Dim line As Integer = Enumerable.Range(7, 20).FirstOrDefault(Function(r) Convert.ToString(xls.Cell("B" & r).Value) = "2" OrElse Convert.ToString(xls.Cell("C" & r).Value) = "2")
             Assert.True(line > 0, "the item is on no line")
             Assert.Equal(12345D, Convert.ToDecimal(xls.Cell("L" & line).Value))

@@ -2,7 +2,7 @@ Imports GrapeCity.Win.ElTabelle
 Imports Jalnorex.Ixvorio.Framework.UI
 Imports Jalnorex.Ixvorio.Zai.Fw.Data
 Imports Jalnorex.Ixvorio.Zai.Fw.DataAccess
-Imports Jalnorex.Ixvorio.Zai.Fw.UI
+Imports Jalnorex.Ixvorio.Framework.DataAccess
 
 ''' <summary>
 ''' The department business kind input (003 frmZaiMsBumonJigyoKbnInput, menu mnuMsBumonJigyoKbnInput):
@@ -12,7 +12,49 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 <Collection("Database")>
 Public Class CMsBumonJigyoKbnInputTests
 
-    Private ReadOnly ui As MenuJobTests.MenuThread = UiThread.Common
+    ''' <summary>
+    ''' The menu offers the job only to a client taxed by business kind per department (089 frmZaiFwMenu.4.vb:428-441:
+    ''' the client's JigyobunruiKbn, the basic information's JigyobunruiHohoKbn "1" and department management on); the
+    ''' seeded client has none of them. Runs the body with them on and puts them back.
+    ''' </summary>
+    Private Shared Sub WithBusinessKindsByDepartment(ByVal context As Jalnorex.Ixvorio.Framework.Data.UserContextData, ByVal body As Action)
+        Dim info = DirectCast(New ZaiBasicInfoDac().SelectInfo(context.JimushoID, context.Komonsaki.NaibuID), ZaiBasicInfoData)
+        Dim kept As Object() = {info.M_ZaiBasicInfo(0)("JigyobunruiHohoKbn"), info.M_ZaiBasicInfo(0)("BumonKanriShiyoKbn")}
+        Dim keptKbn As Object = Nothing
+        Using con = Connection.Create("Pap05DB")
+            con.Open()
+            Using cmd As New SqlClient.SqlCommand("SELECT JigyobunruiKbn FROM M_CmmKomonsakiInfo WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID", con)
+                cmd.Parameters.AddWithValue("@JimushoID", context.JimushoID)
+                cmd.Parameters.AddWithValue("@NaibuID", context.Komonsaki.NaibuID)
+                keptKbn = cmd.ExecuteScalar()
+            End Using
+        End Using
+        Try
+            SetJigyobunruiKbn(context, True)
+            info.M_ZaiBasicInfo(0)("JigyobunruiHohoKbn") = "1"
+            info.M_ZaiBasicInfo(0)("BumonKanriShiyoKbn") = True
+            Call New ZaiBasicInfoDac().UpdateInfo(info)
+            body()
+        Finally
+            SetJigyobunruiKbn(context, keptKbn)
+            info = DirectCast(New ZaiBasicInfoDac().SelectInfo(context.JimushoID, context.Komonsaki.NaibuID), ZaiBasicInfoData)
+            info.M_ZaiBasicInfo(0)("JigyobunruiHohoKbn") = kept(0)
+            info.M_ZaiBasicInfo(0)("BumonKanriShiyoKbn") = kept(1)
+            Call New ZaiBasicInfoDac().UpdateInfo(info)
+        End Try
+    End Sub
+
+    Private Shared Sub SetJigyobunruiKbn(ByVal context As Jalnorex.Ixvorio.Framework.Data.UserContextData, ByVal value As Object)
+        Using con = Connection.Create("Pap05DB")
+            con.Open()
+            Using cmd As New SqlClient.SqlCommand("UPDATE M_CmmKomonsakiInfo SET JigyobunruiKbn = @JigyobunruiKbn WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID", con)
+                cmd.Parameters.AddWithValue("@JigyobunruiKbn", If(value, DBNull.Value))
+                cmd.Parameters.AddWithValue("@JimushoID", context.JimushoID)
+                cmd.Parameters.AddWithValue("@NaibuID", context.Komonsaki.NaibuID)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
 
     <Fact>
     Public Sub ClosingSavesTheChosenKind()
@@ -32,34 +74,22 @@ Public Class CMsBumonJigyoKbnInputTests
         bumon.M_CmmZaiKomonsakiBumonInfo.AddM_CmmZaiKomonsakiBumonInfoRow(row)
         Assert.Equal(1, New CmmZaiKomonsakiBumonInfoDac().InsertInfo(bumon))
         Try
-            Dim failure As String = ui.Run(Function()
-                                               Dim menu As frmZaiFwMenu = Program.CreateMenu()
-                                               menu.Show()
-                                               Application.DoEvents()
-                                               Try
-                                                   menu.ButtonClick(New ZaiFwMenuButton() With {.MenuID = "mnuMsBumonJigyoKbnInput"}, EventArgs.Empty)
-                                                   Application.DoEvents()
-                                                   Dim frm As Form = Application.OpenForms.Cast(Of Form)().SingleOrDefault(Function(f) f.Name = "frmZaiMsBumonJigyoKbnInput" AndAlso f.Visible)
-                                                   If frm Is Nothing Then Return "the menu opened no screen"
-                                                   Dim list = DirectCast(frm.Controls.Find("dgdCmmKomonsakiBumonInfo", True)(0), JalnorexMultiRowSheetEx)
-                                                   Dim r As Integer = Enumerable.Range(0, list.MaxMRows).Where(Function(i) Convert.ToString(list.GetDBValue(New MPosition(i, 0, 0))) = "9396").DefaultIfEmpty(-1).First()
-                                                   If r < 0 Then
-                                                       frm.Close()
-                                                       Return "the list doesn't show the department (" & list.MaxMRows & " rows)"
-                                                   End If
-                                                   ' Column 3 is the business kind (ColumnJigyoKbnIndex); kind 2 is chosen.
-                                                   list.SetDBValue(New MPosition(r, 3, 0), "2", False, False, "")
-                                                   frm.Close()
-                                                   Application.DoEvents()
-                                               Finally
-                                                   ui.CloseMenu()
-                                                   menu.Close()
-                                                   If Not menu.IsDisposed Then menu.ReleaseExclusion() : menu.Dispose()
-                                                   Application.DoEvents()
-                                               End Try
-                                               Return Nothing
-                                           End Function, TimeSpan.FromSeconds(90))
-            Assert.True(failure Is Nothing, failure)
+            Dim listed As Boolean = False
+            Dim shown As Integer = 0
+            Dim job As New BMenuJob(Function(f) False)
+            WithBusinessKindsByDepartment(context, Sub() job.Run("mnuMsBumonJigyoKbnInput", Sub(frm)
+                                                                                               Dim list = DirectCast(frm.Controls.Find("dgdCmmKomonsakiBumonInfo", True)(0), JalnorexMultiRowSheetEx)
+                                                                                               shown = list.MaxMRows
+                                                                                               Dim r As Integer = Enumerable.Range(0, list.MaxMRows).Where(Function(i) Convert.ToString(list.GetDBValue(New MPosition(i, 0, 0))) = "9396").DefaultIfEmpty(-1).First()
+                                                                                               If r < 0 Then Return
+                                                                                               listed = True
+                                                                                               ' Column 3 is the business kind (ColumnJigyoKbnIndex); kind 2 is chosen.
+                                                                                               list.SetDBValue(New MPosition(r, 3, 0), "2", False, False, "")
+                                                                                               frm.Close()
+                                                                                               Application.DoEvents()
+                                                                                           End Sub))
+            Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+            Assert.True(listed, "the list doesn't show the department (" & shown & " rows)")
 
             Dim saved = DirectCast(New CmmZaiKomonsakiBumonInfoDac().SelectInfo(context.JimushoID, context.Komonsaki.NaibuID, 9396), CmmZaiKomonsakiBumonInfoData).M_CmmZaiKomonsakiBumonInfo
             Assert.Equal("2", CStr(saved(0)("JigyoKbn")))

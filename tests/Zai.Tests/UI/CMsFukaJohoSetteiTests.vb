@@ -1,6 +1,4 @@
-Imports Jalnorex.Ixvorio.Framework.UI
 Imports Jalnorex.Ixvorio.Zai.Fw.DataAccess
-Imports Jalnorex.Ixvorio.Zai.Fw.UI
 Imports Jalnorex.Ixvorio.Zai.Ms.UI.ServiceGateway
 
 ''' <summary>
@@ -12,38 +10,21 @@ Imports Jalnorex.Ixvorio.Zai.Ms.UI.ServiceGateway
 <Collection("Database")>
 Public Class CMsFukaJohoSetteiTests
 
-    Private ReadOnly ui As MenuJobTests.MenuThread = UiThread.Common
-
     <Fact>
     Public Sub ChoosingTheBreakdownAskedYesSavesTheChoice()
         Dim context = Program.CreateMenu().UserContext
         Try
-            Dim answer As New CYesToBoxes()
-            Dim failure As String = ui.Run(Function()
-                                               Dim menu As frmZaiFwMenu = Program.CreateMenu()
-                                               menu.Show()
+            Dim closed As Boolean = False
+            Dim job As New BMenuJob(Function(f) False)
+            job.Run("mnuMsFukaJohoSettei", Sub(frm)
+                                               DirectCast(frm.Controls.Find("optKamokuUchiwakeInfoKbn1", True)(0), RadioButton).Checked = True
+                                               frm.Close()
                                                Application.DoEvents()
-                                               Try
-                                                   menu.ButtonClick(New ZaiFwMenuButton() With {.MenuID = "mnuMsFukaJohoSettei"}, EventArgs.Empty)
-                                                   Application.DoEvents()
-                                                   Dim frm As Form = Application.OpenForms.Cast(Of Form)().SingleOrDefault(Function(f) f.Name = "frmZaiMsFukaJohoSettei" AndAlso f.Visible)
-                                                   If frm Is Nothing Then Return "the menu opened no screen"
-                                                   DirectCast(frm.Controls.Find("optKamokuUchiwakeInfoKbn1", True)(0), RadioButton).Checked = True
-                                                   Application.AddMessageFilter(answer)
-                                                   frm.Close()
-                                                   Application.DoEvents()
-                                                   If Not frm.IsDisposed Then Return "the screen did not close"
-                                               Finally
-                                                   Application.RemoveMessageFilter(answer)
-                                                   ui.CloseMenu()
-                                                   menu.Close()
-                                                   If Not menu.IsDisposed Then menu.ReleaseExclusion() : menu.Dispose()
-                                                   Application.DoEvents()
-                                               End Try
-                                               Return Nothing
-                                           End Function, TimeSpan.FromSeconds(90))
-            Assert.True(failure Is Nothing, failure)
-            Assert.True(answer.Asked.Any(), "the close asked nothing")
+                                               closed = frm.IsDisposed
+                                           End Sub)
+            Assert.Empty(job.Errors)
+            Assert.True(closed, "the screen did not close")
+            Assert.True(job.Messages.Any(Function(m) m.Contains("Zai_Con_MakeFukaInfo")), "the close asked nothing: " & String.Join(" | ", job.Messages))
 
             Dim saved = New ZaiMsFukaJohoSetteiBusinessLogicGW().GetData(context)
             Assert.True(saved.ZaiBasicInfoData.M_ZaiBasicInfo(0).UchiwakeshoShiyoKbn)

@@ -3,7 +3,6 @@ Imports GrapeCity.Win.ElTabelle
 Imports Jalnorex.Ixvorio.Framework.UI
 Imports Jalnorex.Ixvorio.Zai.Fw.Data
 Imports Jalnorex.Ixvorio.Zai.Fw.DataAccess
-Imports Jalnorex.Ixvorio.Zai.Fw.UI
 
 ''' <summary>
 ''' The journal dictionary list (003 frmZaiMsShiwakeJishoList, menu mnuMsShiwakeJishoList): it lists the
@@ -13,8 +12,6 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' </summary>
 <Collection("Database")>
 Public Class CMsShiwakeJishoListTests
-
-    Private ReadOnly ui As MenuJobTests.MenuThread = UiThread.Common
 
     <Fact>
     Public Sub F8DeletesTheListedEntryOnClose()
@@ -31,52 +28,30 @@ Public Class CMsShiwakeJishoListTests
         Assert.Equal(1, New ZaiShiwakeJishoDac().InsertInfo(jisho))
         Try
             Dim listed As String = Nothing
-            Dim failure As String = ui.Run(Function()
-                                               Dim answer As New CYesToBoxes()
-                                               Dim menu As frmZaiFwMenu = Program.CreateMenu()
-                                               menu.Show()
-                                               Application.DoEvents()
-                                               Dim frm As Form = Nothing
-                                               Try
-                                                   menu.ButtonClick(New ZaiFwMenuButton() With {.MenuID = "mnuMsShiwakeJishoList"}, EventArgs.Empty)
-                                                   Application.DoEvents()
-                                                   frm = Application.OpenForms.Cast(Of Form)().SingleOrDefault(Function(f) f.Name = "frmZaiMsShiwakeJishoList" AndAlso f.Visible)
-                                                   If frm Is Nothing Then Return "the menu opened no screen"
-                                                   Dim list = DirectCast(frm.Controls.Find("dgdShiwakeJisho", True)(0), JalnorexMultiRowSheetEx)
-                                                   Dim r As Integer = Enumerable.Range(0, list.MaxMRows).Where(Function(i) list(i, 0, 0).Text = "9395").DefaultIfEmpty(-1).First()
-                                                   If r < 0 Then
-                                                       frm.Close()
-                                                       Return "the list doesn't show the entry (" & list.MaxMRows & " rows)"
-                                                   End If
-                                                   listed = list(r, 1, 0).Text
-                                                   ' The user goes into the list (which turns on F6-F8), to the entry's line, and presses F8.
-                                                   frm.GetType().GetMethod("dgdShiwakeJisho_Enter", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, New Object() {list, EventArgs.Empty})
-                                                   list.ActivePosition = New MPosition(r, 0, 0)
-                                                   Application.AddMessageFilter(answer)
-                                                   frm.GetType().GetMethod("uclBaseFunction_F8KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, Nothing)
-                                                   Application.RemoveMessageFilter(answer)
-                                                   frm.Close()
-                                                   Application.DoEvents()
-                                                   If Not frm.IsDisposed Then Return "the screen did not close"
-                                                   ' Closing gave up the screen's lock: it opens again.
-                                                   menu.ButtonClick(New ZaiFwMenuButton() With {.MenuID = "mnuMsShiwakeJishoList"}, EventArgs.Empty)
-                                                   Application.DoEvents()
-                                                   Dim again As Form = Application.OpenForms.Cast(Of Form)().SingleOrDefault(Function(f) f.Name = "frmZaiMsShiwakeJishoList" AndAlso f.Visible)
-                                                   If again Is Nothing Then Return "the screen did not open a second time (its lock stayed)"
-                                                   again.Close()
-                                                   Application.DoEvents()
-                                               Finally
-                                                   ' A close that fails keeps the screen's lock; it is given up here so later tests can open screens.
-                                                   If TypeOf frm Is frmZaiFwFormBase Then DirectCast(frm, frmZaiFwFormBase).ReleaseExclusion()
-                                                   Application.RemoveMessageFilter(answer)
-                                                   ui.CloseMenu()
-                                                   menu.Close()
-                                                   If Not menu.IsDisposed Then menu.ReleaseExclusion() : menu.Dispose()
-                                                   Application.DoEvents()
-                                               End Try
-                                               Return Nothing
-                                           End Function, TimeSpan.FromSeconds(90))
-            Assert.True(failure Is Nothing, failure)
+            Dim shown As Integer = 0
+            Dim closed As Boolean = False
+            Dim again As Form = Nothing
+            Dim job As New BMenuJob(Function(f) False)
+            job.Run("mnuMsShiwakeJishoList", Sub(frm)
+                                                 Dim list = DirectCast(frm.Controls.Find("dgdShiwakeJisho", True)(0), JalnorexMultiRowSheetEx)
+                                                 shown = list.MaxMRows
+                                                 Dim r As Integer = Enumerable.Range(0, list.MaxMRows).Where(Function(i) list(i, 0, 0).Text = "9395").DefaultIfEmpty(-1).First()
+                                                 If r < 0 Then Return
+                                                 listed = list(r, 1, 0).Text
+                                                 ' The user goes into the list (which turns on F6-F8), to the entry's line, and presses F8.
+                                                 frm.GetType().GetMethod("dgdShiwakeJisho_Enter", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, New Object() {list, EventArgs.Empty})
+                                                 list.ActivePosition = New MPosition(r, 0, 0)
+                                                 BMenuJob.Press(frm, 8)
+                                                 frm.Close()
+                                                 Application.DoEvents()
+                                                 closed = frm.IsDisposed
+                                                 ' Closing gave up the screen's lock: it opens again from the same menu.
+                                                 If closed Then again = job.Open("mnuMsShiwakeJishoList")
+                                             End Sub)
+            Assert.Empty(job.Errors)
+            Assert.True(listed IsNot Nothing, "the list doesn't show the entry (" & shown & " rows)")
+            Assert.True(closed, "the screen did not close")
+            Assert.True(again IsNot Nothing, "the screen did not open a second time (its lock stayed)")
             Assert.Equal("辞書テスト", listed)
             Assert.Equal(0, DirectCast(New ZaiShiwakeJishoDac().SelectInfo(context.JimushoID, context.Komonsaki.NaibuID), ZaiShiwakeJishoData).M_ZaiShiwakeJisho.Cast(Of ZaiShiwakeJishoData.M_ZaiShiwakeJishoRow)().Count(Function(j) j.JishoID = 9395))
         Finally

@@ -7,7 +7,9 @@ Imports Jalnorex.Ixvorio.Framework.DataAccess
 ''' procedure in its year-batch mode, the screen reports the end (Zai_Inf_ShoriEnd) and closes itself, and the
 ''' stored balances of the current year carry the journal's month (a June voucher 未成工事支出金 2,000 /
 ''' 買掛金 2,000, accounts the other tests leave alone: the month-3 debit of 未成工事支出金). The voucher is
-''' deleted at the end, and so are the balance rows where there were none before the test.
+''' deleted at the end, and so are the balance rows where there were none before the test. The menu offers the button
+''' only when the client's direct-debit setting is "2" (089 frmZaiFwMenu.4.vb:488-499, a basic-information setting the
+''' user switches in 003, no licence; the seed has "1"): the test sets it and puts it back.
 ''' </summary>
 <Collection("Database")>
 Public Class KGtNenIkkatsuFurikaeJobTests
@@ -29,7 +31,12 @@ Public Class KGtNenIkkatsuFurikaeJobTests
                     If CInt(cmd.ExecuteScalar()) = 0 Then empty.Add(table)
                 End Using
             Next
+            Dim directDebit As Object
+            Using cmd As New SqlCommand("SELECT DirectDebitKbn FROM M_ZaiBasicInfo WHERE JimushoID = '0001' AND NaibuID = 1", con)
+                directDebit = cmd.ExecuteScalar()
+            End Using
             Try
+                Exec(con, "UPDATE M_ZaiBasicInfo SET DirectDebitKbn = '2' WHERE JimushoID = '0001' AND NaibuID = 1")
                 Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 8, 2000, 4, 2000, 2000)",
                      Serial, New Date(2026, 6, 12))
                 job.Run("mnuGtNenIkkatsuFurikaeKeisan", Sub(screen)
@@ -40,6 +47,7 @@ Public Class KGtNenIkkatsuFurikaeJobTests
                     kari = cmd.ExecuteScalar()
                 End Using
             Finally
+                Exec(con, "UPDATE M_ZaiBasicInfo SET DirectDebitKbn = @p0 WHERE JimushoID = '0001' AND NaibuID = 1", directDebit)
                 Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", Serial)
                 For Each table As String In empty
                     Exec(con, "DELETE FROM " & table & " WHERE JimushoID = '0001' AND NaibuID = 1")

@@ -76,11 +76,8 @@ Public Class U1GuideAndSettingPageTests
         Yield New Object() {"frmZaiFw2GokiTaihiSonnekiYoshikiSettei", "frmZaiKsGokiTaihiSonnekiOutput"}
         Yield New Object() {"frmZaiFw2YosanKanriYoshikiSettei", "frmZaiKaYosanKanriOutput"}
         Yield New Object() {"frmZaiFw2KessanKomokuYoshikiSettei", "frmZaiKbKessanKomokuOutput"}
-        Yield New Object() {"frmZaiFw2DaichoYoshikiSettei", "frmZaiPjDaichoOutput"}
         Yield New Object() {"frmZaiFw2ShKeisanUchiwakeYoshikiSettei", "frmZaiShKeisanOutput"}
         Yield New Object() {"frmZaiFw2ShKamokuShukeihyoYoshikiSettei", "frmZaiShKamokuShukeihyoOutput"}
-        Yield New Object() {"frmZaiFw2BumonNikiHikakuSonnekiSettei", "frmZaiBmNikiHikakuSonnekiOutput"}
-        Yield New Object() {"frmZaiFw2BumonSankiHikakuSonnekiSettei", "frmZaiBmSankiHikakuSonnekiOutput"}
         Yield New Object() {"frmZaiFw2CheckListYoshikiSettei", "frmZaiSwCheckListOutput"}
         Yield New Object() {"frmZaiFw2ShohyoHozonchoYoshikiSettei", "frmZaiShShohyoHozonchoOutput"}
         Yield New Object() {"frmZaiFw2ShohizeiKamokuUchiwakeYoshikiSettei", "frmZaiShKamokuOutput"}

@@ -1,0 +1,13 @@
+' Written for this build: the template of dgdKaikeiDataHyodai is the designer's .resx entry
+' "dgdKaikeiDataHyodai.Data", which frmZaiSpKaikeiDataHyodaiInput.resx doesn't hold. This gives the plainest
+' template the screen's code reads: one row of the five cells of HyodaiColumn (title, data kbn, closing kbn,
+' detail/total kbn, the setting column whose Enter opens the detail screen), made before Load.
+Partial Public Class frmZaiSpKaikeiDataHyodaiInput
+
+    ''' <summary>テンプレートのセルを作ってから読み込みます</summary>
+    Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+        Me.dgdKaikeiDataHyodai.Template.Cells.MaxColumns = 5
+        MyBase.OnLoad(e)
+    End Sub
+
+End Class

@@ -1,0 +1,98 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports Jalnorex.Ixvorio.Framework.DataAccess
+Imports Jalnorex.Ixvorio.Framework.UI
+Imports Jalnorex.Ixvorio.Zai.Fw.UI
+
+''' <summary>
+''' The accounting-data extraction jobs of 019. The menu's start gives the office its default extraction title
+''' (ZaiFwMenuLogic.SetKaikeiDataChushutsuDefaultData: 残高出力用, file 抽出１, eight detail items).
+''' mnuSpKaikeiDataChushutsu (frmZaiSpKaikeiDataChushutsu): the title is added to the chosen list, month April, F10
+''' answered Yes, and the folder dialog OK on the office's export folder (M_FwkFolderSetting ExportFolderPath, set
+''' by the test to a temp folder): the file is written there with the seeded client's name and accounts.
+''' mnuSpKaikeiDataHyodaiInput (frmZaiSpKaikeiDataHyodaiInput): SF8 on the second line copies the title above;
+''' closing the screen saves it: the copy and its detail items are read back. Rows and folders are removed at the end.
+''' </summary>
+<Collection("Database")>
+Public Class BSpKaikeiDataJobTests
+
+    Private Const Serial As Integer = 99451
+
+    <Fact>
+    Public Sub F10WritesTheTitlesFileIntoTheChosenFolder()
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "bkaikei" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim job As New BMenuJob(Function(f) False)
+        Dim written As String() = Nothing
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 1, 4321, 5, 4321, 4321)", Serial, New Date(2026, 4, 20))
+                Exec(con, "INSERT INTO M_FwkFolderSetting (FolderPath, JimushoID, FolderKey) VALUES (@p0, '0001', 'ExportFolderPath')", folder)
+                job.Run("mnuSpKaikeiDataChushutsu", Sub(screen)
+                                                        DirectCast(screen.Controls.Find("dgdHyodai", True).Single(), JalnorexMultiRowSheetEx).ActivePosition = New GrapeCity.Win.ElTabelle.MPosition(0, 0, 0)
+                                                        DirectCast(screen.Controls.Find("btnTsuika", True).Single(), Button).PerformClick()
+                                                        DirectCast(screen.Controls.Find("uclExportMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                                        BMenuJob.Press(screen, 10)
+                                                    End Sub)
+                Dim file As String = Path.Combine(folder, "1001", "抽出１.CSV")
+                If IO.File.Exists(file) Then written = IO.File.ReadAllLines(file, Text.Encoding.GetEncoding("shift_jis"))
+            Finally
+                Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", Serial)
+                Exec(con, "DELETE FROM M_FwkFolderSetting WHERE JimushoID = '0001' AND FolderKey = 'ExportFolderPath'")
+                Directory.Delete(folder, True)
+            End Try
+        End Using
+        Assert.Empty(job.Errors)
+        Assert.NotNull(written)
+        Assert.Equal("""サンプル商事株式会社""", written(0))
+        Assert.Contains("""現金"",111,"""",0,""0"",""0"",4321,0,4321,4321,0,0,4321,4321", written)
+    End Sub
+
+    <Fact>
+    Public Sub SF8CopiesTheTitleAboveAndClosingSavesIt()
+        Dim titles As New List(Of String)()
+        Dim items As New Dictionary(Of Integer, Integer)()
+        Dim job As New BMenuJob(Function(f) False)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                job.Run("mnuSpKaikeiDataHyodaiInput", Sub(screen)
+                                                          DirectCast(screen.Controls.Find("dgdKaikeiDataHyodai", True).Single(), JalnorexMultiRowSheetEx).ActivePosition = New GrapeCity.Win.ElTabelle.MPosition(1, 4, 0)
+                                                          DirectCast(screen.Controls.Find("uclBaseFunction", True).Single(), JalnorexFunctionControl).PerformFunctionKey(8, True)
+                                                      End Sub)
+                Using cmd As New SqlCommand("SELECT SortNumber, SerialNumber, Hyodai FROM M_ZaiKaikeiDataExportShiji WHERE JimushoID = '0001' ORDER BY SortNumber", con)
+                    Using reader As SqlDataReader = cmd.ExecuteReader()
+                        While reader.Read()
+                            titles.Add(String.Format("{0} {1} {2}", reader(0), reader(1), reader(2)))
+                        End While
+                    End Using
+                End Using
+                Using cmd As New SqlCommand("SELECT SerialNumber, COUNT(*) FROM M_ZaiKaikeiDataExportShijiShosai WHERE JimushoID = '0001' GROUP BY SerialNumber", con)
+                    Using reader As SqlDataReader = cmd.ExecuteReader()
+                        While reader.Read()
+                            items(CInt(reader(0))) = CInt(reader(1))
+                        End While
+                    End Using
+                End Using
+            Finally
+                Exec(con, "DELETE FROM M_ZaiKaikeiDataExportShijiShosai WHERE JimushoID = '0001' AND SerialNumber <> 1")
+                Exec(con, "DELETE FROM M_ZaiKaikeiDataExportShiji WHERE JimushoID = '0001' AND SerialNumber <> 1")
+            End Try
+        End Using
+        Assert.Empty(job.Errors)
+        Assert.Equal({"1 1 残高出力用", "2 2 残高出力用"}, titles)
+        Assert.Equal(8, items(1))
+        Assert.Equal(8, items(2))
+    End Sub
+
+    Private Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)
+        Using cmd As New SqlCommand(sql, con)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i.ToString(), values(i))
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+End Class

@@ -1,0 +1,58 @@
+Imports Jalnorex.Ixvorio.Zai.Cf.DataAccess
+Imports Jalnorex.Ixvorio.Zai.Cf.UI.ServiceGateway
+Imports Jalnorex.Ixvorio.Zai.Fw.Data
+Imports Jalnorex.Ixvorio.Zai.Fw.DataAccess
+
+''' <summary>
+''' The cash-flow calculation period (048 frmZaiCfKeisanKikanSettei, menu mnuCfKeisanKikanSettei): for a client
+''' using cash flow with no period yet, the half year chosen and F10, its questions answered Yes, takes the
+''' financial data of the period's months and saves the period (kind "2", the period's first month to its sixth)
+''' in the basic information, after which the menu offers the other cash-flow jobs. The test starts from
+''' cash-flow accounts made from the client's account system (CFKamokuTaikeiID = KamokuTaikeiID, so F10 does
+''' not rebuild them), and puts the basic information back and removes the cash-flow data F10 wrote at the end.
+''' </summary>
+<Collection("Database")>
+Public Class CCfKeisanKikanSetteiTests
+
+    Private Shared ReadOnly Kept As String() = {"CFKamokuTaikeiID", "KeisanKikankbn", "ShihankiKbn", "KeisanKikanFrom", "KeisanKikanTo", "KessanTsukiShiteiKbn"}
+
+    <Fact>
+    Public Sub F10SavesTheChosenHalfYear()
+        Dim context = Program.CreateMenu().UserContext
+        Dim info = DirectCast(New ZaiBasicInfoDac().SelectInfo(context.JimushoID, context.Komonsaki.NaibuID), ZaiBasicInfoData)
+        Dim before As Object() = Kept.Select(Function(c) info.M_ZaiBasicInfo(0)(c)).ToArray()
+        info.M_ZaiBasicInfo(0)("CFKamokuTaikeiID") = info.M_ZaiBasicInfo(0)("KamokuTaikeiID")
+        Call New ZaiBasicInfoDac().UpdateInfo(info)
+        Try
+            Dim job As New BMenuJob(Function(f) False)
+            Dim offered As New BMenuJob(Function(f) False)
+            Dim saved As ZaiBasicInfoData.M_ZaiBasicInfoRow = Nothing
+            CCfCashFlowOn.Run(Nothing, Sub()
+                                           job.Run("mnuCfKeisanKikanSettei", Sub(frm)
+                                                                                 DirectCast(frm.Controls.Find("optKeisanKikankbn1", True)(0), RadioButton).Checked = True
+                                                                                 BMenuJob.Press(frm, 10)
+                                                                             End Sub)
+                                           saved = New ZaiCfKeisanKikanSetteiLogicGW().GetKeisanKiKan(context).M_ZaiBasicInfo(0)
+                                           ' With a period saved, a new menu offers the other cash-flow jobs.
+                                           offered.Run("mnuCfKamokuInput", Sub(frm)
+                                                                           End Sub)
+                                       End Sub)
+            Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+            Assert.True(offered.Errors.Count = 0, String.Join(Environment.NewLine, offered.Errors))
+
+            Assert.Equal("2", saved.KeisanKikankbn)
+            Assert.Equal(context.Komonsaki.FromJigyoNendo, saved.KeisanKikanFrom)
+            Assert.Equal(context.Komonsaki.FromJigyoNendo.AddMonths(6).AddDays(-1), saved.KeisanKikanTo)
+        Finally
+            Call New ZaiCfCfZaimuZandakaDac().DeleteInfoKikbnBetsuCfZaimuZandaka(context.JimushoID, context.Komonsaki.NaibuID, Jalnorex.Ixvorio.Zai.Cf.Data.ZaiCfConst.kikbn.futsuKi)
+            Call New ZaiCFKanjoKamokuDac().DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID)
+            Call New ZaiCFHojoKamokuDac().DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID)
+            info = DirectCast(New ZaiBasicInfoDac().SelectInfo(context.JimushoID, context.Komonsaki.NaibuID), ZaiBasicInfoData)
+            For i As Integer = 0 To Kept.Length - 1
+                info.M_ZaiBasicInfo(0)(Kept(i)) = before(i)
+            Next
+            Call New ZaiBasicInfoDac().UpdateInfo(info)
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,84 @@
+Imports System.Data.SqlClient
+Imports GrapeCity.Win.ElTabelle
+Imports Jalnorex.Ixvorio.Framework.DataAccess
+Imports Jalnorex.Ixvorio.Framework.UI
+
+''' <summary>
+''' The sub-account input (003 frmZaiMsHojoKamokuInput, menu mnuMsHojoKamokuInput): with the account 131 (普通預金)
+''' chosen by its code and its sub-accounts switched on, a sub-account typed on the sheet's second line (code 001, name
+''' テスト補助) is saved when the screen closes, and the screen opened again lists it for the account. The account's
+''' settings, its sub-accounts and the history rows the save writes are put back at the end.
+''' </summary>
+<Collection("Database")>
+Public Class CMsHojoKamokuInputTests
+
+    Private Const KamokuNaibuID As Integer = 2
+
+    <Fact>
+    Public Sub TypedSubAccountIsSavedAndListedAgain()
+        Dim start As Date = Date.Now.AddMinutes(-1)
+        Dim stored As New List(Of String)()
+        Dim listed As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                job.Run("mnuMsHojoKamokuInput", Sub(screen)
+                                                    Dim sheet As JalnorexMultiRowSheetEx = ChooseAccount(screen)
+                                                    DirectCast(screen.Controls.Find("optHojoShiyoKbn1", True).Single(), RadioButton).Checked = True
+                                                    Application.DoEvents()
+                                                    Dim view As DataGridView = sheet.Controls.OfType(Of DataGridView)().Single()
+                                                    For Each typed In {New With {.Column = 0, .Text = "001"}, New With {.Column = 1, .Text = "テスト補助"}}
+                                                        sheet.ActivePosition = New MPosition(1, typed.Column, 0)
+                                                        sheet.EditState = True
+                                                        view.EditingControl.Text = typed.Text
+                                                        sheet.EditState = False
+                                                        Application.DoEvents()
+                                                    Next
+                                                    screen.Close()
+                                                    Application.DoEvents()
+                                                End Sub)
+                Using cmd As New SqlCommand("SELECT HojoNaibuID, HojoCode, HojoName FROM M_ZaiHojoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0 ORDER BY HojoNaibuID", con)
+                    cmd.Parameters.AddWithValue("@p0", KamokuNaibuID)
+                    Using reader As SqlDataReader = cmd.ExecuteReader()
+                        While reader.Read()
+                            stored.Add(String.Format("{0} {1} {2}", reader(0), reader(1).ToString().Trim(), reader(2)))
+                        End While
+                    End Using
+                End Using
+                job.Run("mnuMsHojoKamokuInput", Sub(screen)
+                                                    Dim sheet As JalnorexMultiRowSheetEx = ChooseAccount(screen)
+                                                    listed = sheet(1, 0, 0).Text & " " & sheet(1, 1, 0).Text
+                                                End Sub)
+            Finally
+                Exec(con, "DELETE FROM M_ZaiHojoZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", KamokuNaibuID)
+                Exec(con, "DELETE FROM M_ZaiHojoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", KamokuNaibuID)
+                Exec(con, "UPDATE M_ZaiKanjoKamoku SET HojoShiyoKbn = 0, SpaceHojoShiyoKbn = 0, HojoNameTenkiKbn = 0, HojoMeisaiOutputKbn = 0 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", KamokuNaibuID)
+                Exec(con, "DELETE FROM M_ZaiHistoryMaster WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0 AND TimeStampDate >= @p1", KamokuNaibuID, start)
+            End Try
+        End Using
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        ' Line 0 is the account's blank sub-account (internal ID 0) the save creates; the typed one gets the next ID.
+        Assert.Equal(New String() {"0  補助ｺｰﾄﾞ指定なし", "1 001 テスト補助"}, stored.ToArray())
+        Assert.Equal("001 テスト補助", listed)
+    End Sub
+
+    ''' <summary>Types the account code 131 as the user does (the code box's own Validated chooses the account).</summary>
+    Private Shared Function ChooseAccount(ByVal screen As Form) As JalnorexMultiRowSheetEx
+        Dim code As Control = screen.Controls.Find("uclKamokuCode", True).Single().Controls.Find("txtKamokuCode", True).Single()
+        code.Text = "131"
+        GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(code, New Object() {EventArgs.Empty})
+        Application.DoEvents()
+        Return DirectCast(screen.Controls.Find("dgdHojoKamoku", True).Single(), JalnorexMultiRowSheetEx)
+    End Function
+
+    Private Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)
+        Using cmd As New SqlCommand(sql, con)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i.ToString(), values(i))
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+End Class

@@ -1,0 +1,53 @@
+Imports System.Data.SqlClient
+Imports Jalnorex.Ixvorio.Framework.DataAccess
+Imports Jalnorex.Ixvorio.Framework.UI
+
+''' <summary>
+''' The balance input (003 frmZaiMsZandakaInput, menu mnuMsZandakaInput): opening balances typed for 現金 (111) and
+''' 買掛金 (311), 50,000 each so debit and credit agree, are saved as the accounts' opening balances of the current
+''' year when the screen closes (M_ZaiKamokuZandaka.KishuZandaka, KiKbn 1). The balance rows are removed at the end.
+''' </summary>
+<Collection("Database")>
+Public Class CMsZandakaInputTests
+
+    <Fact>
+    Public Sub CloseStoresTheTypedOpeningBalances()
+        Dim stored As New List(Of String)()
+        Dim job As New BMenuJob(Function(f) False)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                job.Run("mnuMsZandakaInput", Sub(screen)
+                                                 Dim sheet = DirectCast(screen.Controls.Find("shtKamokuZandakaTsuki", True).Single(), JalnorexSheetEx)
+                                                 Dim view As DataGridView = sheet.Controls.OfType(Of DataGridView)().Single()
+                                                 For Each code As String In {"111", "311"}
+                                                     Dim row As Integer = Enumerable.Range(0, sheet.MaxRows).First(Function(r) sheet(0, r).Text = code)
+                                                     ' Column 4 is the opening balance (期首残高) of the month sheet.
+                                                     sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(4, row)
+                                                     sheet.EditState = True
+                                                     view.EditingControl.Text = "50000"
+                                                     sheet.EditState = False
+                                                     Application.DoEvents()
+                                                 Next
+                                                 screen.Close()
+                                                 Application.DoEvents()
+                                             End Sub)
+                Using cmd As New SqlCommand("SELECT KamokuNaibuID, KishuZandaka FROM M_ZaiKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID IN (1, 4) AND KiKbn = '1' ORDER BY KamokuNaibuID", con)
+                    Using reader As SqlDataReader = cmd.ExecuteReader()
+                        While reader.Read()
+                            stored.Add(String.Format("{0} {1:0}", reader(0), reader(1)))
+                        End While
+                    End Using
+                End Using
+            Finally
+                Using cmd As New SqlCommand("DELETE FROM M_ZaiKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID IN (1, 4)", con)
+                    cmd.ExecuteNonQuery()
+                End Using
+            End Try
+        End Using
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        ' 111 is the account with internal ID 1, 311 the one with 4.
+        Assert.Equal(New String() {"1 50000", "4 50000"}, stored.ToArray())
+    End Sub
+
+End Class

@@ -1,0 +1,104 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports System.Text.RegularExpressions
+Imports Jalnorex.Ixvorio.Framework.DataAccess
+Imports Jalnorex.Ixvorio.Zai.Fw.UI
+
+''' <summary>
+''' The comparison closing statement (mnuKsHikakuKessanshoInput: 089 opens 006 frmZaiKsInput in mode "1"): the
+''' conditions dialog (frmZaiKsInputShiji) answered with March and OK, F9 on the statement screen opens the comparison
+''' output (frmZaiKsHikakuOutput); there PDF, no cover, F9 prints through 004 ZaiKsKessanshoOutputEdit the comparison
+''' balance sheet with the client's name and 売掛金 (an account the other tests leave alone) at its May voucher of
+''' 80,000 in the current column. The test writes what the seed leaves to the client's creation or to the user: the
+''' client's closing statement and its 23 equity lines with nothing entered (M_ZaiKessansho, M_ZaiKessanshoKabunushi, as
+''' 031 ZaiFw2CreateKomonsakiLogic makes them; the screen's Load reads them), the style's comparison year "0" (the
+''' current year, F6), a report order line for 売掛金 on the asset side of report 9 (V_ZaiChohyoOrderEx, with the
+''' account's own columns as the view joins them) and the voucher; it puts all of it back at the end, and the statement
+''' rows the screen saves.
+''' </summary>
+<Collection("Database")>
+Public Class KKsHikakuKessanshoJobTests
+
+    Private Const Serial As Integer = 8800994
+    Private Const Renban As Integer = 991
+
+    <Fact>
+    Public Sub F9PrintsTheComparisonBalanceSheet()
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
+        Directory.CreateDirectory(dir)
+        Dim before As String() = Directory.GetFiles(dir, "ZaiKsKessanshoOutputEdit-*")
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name = "frmZaiKsInputShiji" Then
+                                        DirectCast(f.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 3
+                                        DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
+                                        Return True
+                                    End If
+                                    If f.Name = "frmZaiKsHikakuOutput" Then
+                                        DirectCast(f.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                        DirectCast(f.Controls.Find("optHyoshi1", True).Single(), RadioButton).Checked = True
+                                        BMenuJob.Press(f, 9)
+                                        f.Close()
+                                        Return True
+                                    End If
+                                    Return False
+                                End Function)
+        Dim tables As String() = {"M_ZaiKessansho", "M_ZaiKessanshoKabunushi", "M_ZaiKessanshoYakuinKansayaku", "M_ZaiKessanshoChukiDai", "M_ZaiKessanshoChukiSho", "M_ZaiKessanshoRiekikinShobun", "M_ZaiKessanshoRiekikinShobunName"}
+        Dim empty As New List(Of String)()
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            For Each table As String In tables
+                If CInt(Scalar(con, "SELECT COUNT(*) FROM " & table & " WHERE JimushoID = '0001' AND NaibuID = 1")) = 0 Then empty.Add(table)
+            Next
+            Dim nendo As Object = Scalar(con, "SELECT HikakuKessanTaishoNendo FROM M_ZaiOutputStyle WHERE JimushoID = '0001' AND NaibuID = 1")
+            Try
+                If empty.Contains("M_ZaiKessansho") Then Exec(con, "INSERT INTO M_ZaiKessansho (JimushoID, NaibuID) VALUES ('0001', 1)")
+                If empty.Contains("M_ZaiKessanshoKabunushi") Then
+                    For r As Integer = 1 To 23
+                        Exec(con, "INSERT INTO M_ZaiKessanshoKabunushi (JimushoID, NaibuID, Renban) VALUES ('0001', 1, @p0)", r)
+                    Next
+                End If
+                Exec(con, "UPDATE M_ZaiOutputStyle SET HikakuKessanTaishoNendo = '0' WHERE JimushoID = '0001' AND NaibuID = 1")
+                Exec(con, "INSERT INTO V_ZaiChohyoOrderEx (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, ZeroOutputKbn, GyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KingakuOutputKbn, " &
+                          "KamokuShiyoKbn, KamokuCode, KamokuCodeChar, KamokuName, KamokuHyojiName, KamokuYosoKbn, KamokuKariKashiKbn, KamokuBSPLKbn) " &
+                          "SELECT JimushoID, NaibuID, 9, 1, @p0, '0', 'P', '0', '0', '0', '0', '0', '0', KamokuNaibuID, 1, ShiyoKbn, KamokuCode, KamokuCodeChar, KamokuName, HyojiName, YosoKbn, KariKashiKbn, BSPLKbn " &
+                          "FROM M_ZaiKanjoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 3", Renban)
+                Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 3, 80000, 5, 80000, 80000)",
+                     Serial, New Date(2026, 5, 20))
+                job.Run("mnuKsHikakuKessanshoInput", Sub(screen) BMenuJob.Press(screen, 9))
+            Finally
+                Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", Serial)
+                Exec(con, "DELETE FROM V_ZaiChohyoOrderEx WHERE JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 9 AND GyoRenban = @p0", Renban)
+                Exec(con, "UPDATE M_ZaiOutputStyle SET HikakuKessanTaishoNendo = @p0 WHERE JimushoID = '0001' AND NaibuID = 1", nendo)
+                For Each table As String In empty
+                    Exec(con, "DELETE FROM " & table & " WHERE JimushoID = '0001' AND NaibuID = 1")
+                Next
+            End Try
+        End Using
+        Assert.Empty(job.Errors)
+        Assert.DoesNotContain(job.Messages, Function(m) m.Contains("エラー"))
+        Dim printed As String() = Directory.GetFiles(dir, "ZaiKsKessanshoOutputEdit-*").Except(before).ToArray()
+        Assert.True(printed.Length = 1, "F9 printed " & printed.Length & " files")
+        Dim text As String = File.ReadAllText(printed(0))
+        Assert.Matches(New Regex(" Title: 比\s+較\s+貸\s+借\s+対\s+照\s+表\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" KomonsakiNameUe: サンプル商事株式会社\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" KamokuName1: 売\s+掛\s+金\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" TokiZandaka: 80,000\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" ZenkihiZogengaku: 80,000\r?$", RegexOptions.Multiline), text)
+    End Sub
+
+    Private Shared Function Scalar(ByVal con As SqlConnection, ByVal sql As String) As Object
+        Using cmd As New SqlCommand(sql, con)
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)
+        Using cmd As New SqlCommand(sql, con)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i.ToString(), values(i))
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+End Class
