@@ -196,8 +196,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         End Function
 
         ''' <summary>
-        ''' 画面ID の画面を呼び出し元の画面の位置に開きます。呼び出し元は残り、新しい画面の親画面として
-        ''' 閉じたときに ChildFormClosed を受けます(呼び出し元は ChildFormClosed や FindParentForm で戻りを受けます)。
+        ''' 画面ID の画面を呼び出し元の画面の子として開きます。呼び出し元は残り、新しい画面が閉じたときに
+        ''' ChildFormClosed を受けます(呼び出し元は ChildFormClosed や FindParentForm で戻りを受けます)。
         ''' </summary>
         Public Function OpenReplace(ByVal formID As String, ByVal current As Form, ByVal holder As DataHolder) As Boolean
             Return Open(formID, current, holder)
