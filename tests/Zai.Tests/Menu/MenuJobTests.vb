@@ -1,8 +1,6 @@
-﻿Imports System.Data.SqlClient
-Imports System.IO
+﻿Imports System.IO
 Imports System.Text.RegularExpressions
 Imports System.Threading
-Imports Jalnorex.Ixvorio.Framework.DataAccess
 Imports Jalnorex.Ixvorio.Framework.UI
 Imports Jalnorex.Ixvorio.Zai
 Imports Jalnorex.Ixvorio.Zai.Fw.UI
@@ -191,25 +189,11 @@ Public Class MenuJobTests
             New Object() {"M_ZaiBasicInfo", "DirectDebitKbn", "2"},
             New Object() {"M_ZaiBasicInfo", "FintechShiyoKbn", True},
             New Object() {"M_CmmKomonsakiInfo", "JigyobunruiKbn", True}}
-        Private ReadOnly seeded As New List(Of Object)()
+        Private seeded As Object()
 
         ''' <summary>Switches the settings on (once) for the menu jobs' own run; the shared UI thread leaves them as seeded.</summary>
         Public Sub SwitchSettingsOn()
-            If seeded.Count = 0 Then SwitchSettings(False)
-        End Sub
-
-        Private Sub SwitchSettings(restore As Boolean)
-            Using con As SqlConnection = Connection.Create("Pap05DB")
-                con.Open()
-                For i As Integer = 0 To Settings.Length - 1
-                    Dim where As String = " FROM " & Settings(i)(0).ToString() & " WHERE JimushoID = '0001' AND NaibuID = 1"
-                    If Not restore Then seeded.Add(New SqlCommand("SELECT " & Settings(i)(1).ToString() & where, con).ExecuteScalar())
-                    Using cmd As New SqlCommand("UPDATE " & Settings(i)(0).ToString() & " SET " & Settings(i)(1).ToString() & " = @value" & where.Substring(where.IndexOf(" WHERE")), con)
-                        cmd.Parameters.AddWithValue("@value", If(restore, seeded(i), Settings(i)(2)))
-                        cmd.ExecuteNonQuery()
-                    End Using
-                Next
-            End Using
+            If seeded Is Nothing Then seeded = ClientSettings.Switch(Settings)
         End Sub
 
         Private Sub Start()
@@ -322,7 +306,7 @@ Public Class MenuJobTests
 
         Public Sub Dispose() Implements IDisposable.Dispose
             Trace.Listeners.Remove(errors)
-            If seeded.Count > 0 Then SwitchSettings(True)
+            If seeded IsNot Nothing Then ClientSettings.Restore(Settings, seeded)
             If uiThread Is Nothing OrElse hung IsNot Nothing Then Return
             ' Closing the menu frees the office's lock for the next start in the collection.
             invoker.BeginInvoke(New MethodInvoker(Sub()

@@ -22,13 +22,10 @@ Public Class BBmMotochoOutputJobTests
         Dim job As New BMenuJob(Function(f) False)
         Using con As SqlConnection = Connection.Create("Pap05DB")
             con.Open()
-            Dim bumonKanri As Object
-            Using cmd As New SqlCommand("SELECT BumonKanriShiyoKbn FROM M_ZaiBasicInfo WHERE JimushoID = '0001' AND NaibuID = 1", con)
-                bumonKanri = If(cmd.ExecuteScalar(), DBNull.Value)
-            End Using
+            ' The department menu is offered only with the client's department management on (the user's own setting).
+            Dim departments As Object()() = New Object()() {New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}}
+            Dim bumonKanri As Object() = ClientSettings.Switch(departments)
             Try
-                ' The department menu is offered only with the client's department management on (the user's own setting).
-                Exec(con, "UPDATE M_ZaiBasicInfo SET BumonKanriShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1")
                 Exec(con, "INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, @p0, 'B48', N'B48部門', '', '0', '0', '0', '0', 1)", BumonNaibuID)
                 Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku, Tekiyo) VALUES ('0001', 1, @p0, 0, '0', @p1, 7, @p2, 4567, 1, 4567, 4567, N'B48手数料')",
                      SerialNumber, New Date(2026, 4, 24), BumonNaibuID)
@@ -41,7 +38,7 @@ Public Class BBmMotochoOutputJobTests
             Finally
                 Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber)
                 Exec(con, "DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID)
-                Exec(con, "UPDATE M_ZaiBasicInfo SET BumonKanriShiyoKbn = @p0 WHERE JimushoID = '0001' AND NaibuID = 1", bumonKanri)
+                ClientSettings.Restore(departments, bumonKanri)
             End Try
         End Using
         Dim printed = Directory.GetFiles(dir, "ZaiBmMotochoOutputEdit-*").Except(before).ToArray()

@@ -21,13 +21,10 @@ Public Class BBmZandakaInputJobTests
         Dim job As New BMenuJob(Function(f) False)
         Using con As SqlConnection = Connection.Create("Pap05DB")
             con.Open()
-            Dim bumonKanri As Object
-            Using cmd As New SqlCommand("SELECT BumonKanriShiyoKbn FROM M_ZaiBasicInfo WHERE JimushoID = '0001' AND NaibuID = 1", con)
-                bumonKanri = If(cmd.ExecuteScalar(), DBNull.Value)
-            End Using
+            ' The department menu is offered only with the client's department management on (the user's own setting).
+            Dim departments As Object()() = New Object()() {New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}}
+            Dim bumonKanri As Object() = ClientSettings.Switch(departments)
             Try
-                ' The department menu is offered only with the client's department management on (the user's own setting).
-                Exec(con, "UPDATE M_ZaiBasicInfo SET BumonKanriShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1")
                 Exec(con, "INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, @p0, 'B49', N'B49部門', '', '0', '0', '0', '0', 1)", BumonNaibuID)
                 Exec(con, "UPDATE M_ZaiKanjoKamoku SET BumonShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuCode = 511")
                 job.Run("mnuBmZandakaInput", Sub(screen)
@@ -60,7 +57,7 @@ Public Class BBmZandakaInputJobTests
                 Exec(con, "DELETE FROM M_ZaiBumonKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID)
                 Exec(con, "UPDATE M_ZaiKanjoKamoku SET BumonShiyoKbn = 0 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuCode = 511")
                 Exec(con, "DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID)
-                Exec(con, "UPDATE M_ZaiBasicInfo SET BumonKanriShiyoKbn = @p0 WHERE JimushoID = '0001' AND NaibuID = 1", bumonKanri)
+                ClientSettings.Restore(departments, bumonKanri)
             End Try
         End Using
         Assert.Empty(job.Errors)

@@ -1,6 +1,3 @@
-Imports Jalnorex.Ixvorio.Zai.Fw.Data
-Imports Jalnorex.Ixvorio.Zai.Fw.DataAccess
-
 ''' <summary>
 ''' The menu offers the cash-flow jobs only to a client that uses cash flow (M_ZaiBasicInfo.CFShiyoKbn, page button
 ''' btnMenu8, 089 frmZaiFwMenu.4.vb:126) and, but for the period setting, has a calculation period kind
@@ -10,20 +7,9 @@ Imports Jalnorex.Ixvorio.Zai.Fw.DataAccess
 Friend Module CCfCashFlowOn
 
     Friend Sub Run(ByVal kind As String, ByVal body As Action)
-        Dim context = Program.CreateMenu().UserContext
-        Dim info = DirectCast(New ZaiBasicInfoDac().SelectInfo(context.JimushoID, context.Komonsaki.NaibuID), ZaiBasicInfoData)
-        Dim kept As Object() = {info.M_ZaiBasicInfo(0)("CFShiyoKbn"), info.M_ZaiBasicInfo(0)("KeisanKikankbn")}
-        info.M_ZaiBasicInfo(0)("CFShiyoKbn") = True
-        If kind IsNot Nothing Then info.M_ZaiBasicInfo(0)("KeisanKikankbn") = kind
-        Call New ZaiBasicInfoDac().UpdateInfo(info)
-        Try
-            body()
-        Finally
-            info = DirectCast(New ZaiBasicInfoDac().SelectInfo(context.JimushoID, context.Komonsaki.NaibuID), ZaiBasicInfoData)
-            info.M_ZaiBasicInfo(0)("CFShiyoKbn") = kept(0)
-            info.M_ZaiBasicInfo(0)("KeisanKikankbn") = kept(1)
-            Call New ZaiBasicInfoDac().UpdateInfo(info)
-        End Try
+        Dim settings As New List(Of Object()) From {New Object() {"M_ZaiBasicInfo", "CFShiyoKbn", True}}
+        If kind IsNot Nothing Then settings.Add(New Object() {"M_ZaiBasicInfo", "KeisanKikankbn", kind})
+        ClientSettings.Run(settings.ToArray(), body)
     End Sub
 
 End Module

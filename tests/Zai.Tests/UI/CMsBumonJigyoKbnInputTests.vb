@@ -2,7 +2,6 @@ Imports GrapeCity.Win.ElTabelle
 Imports Jalnorex.Ixvorio.Framework.UI
 Imports Jalnorex.Ixvorio.Zai.Fw.Data
 Imports Jalnorex.Ixvorio.Zai.Fw.DataAccess
-Imports Jalnorex.Ixvorio.Framework.DataAccess
 
 ''' <summary>
 ''' The department business kind input (003 frmZaiMsBumonJigyoKbnInput, menu mnuMsBumonJigyoKbnInput):
@@ -17,43 +16,10 @@ Public Class CMsBumonJigyoKbnInputTests
     ''' the client's JigyobunruiKbn, the basic information's JigyobunruiHohoKbn "1" and department management on); the
     ''' seeded client has none of them. Runs the body with them on and puts them back.
     ''' </summary>
-    Private Shared Sub WithBusinessKindsByDepartment(ByVal context As Jalnorex.Ixvorio.Framework.Data.UserContextData, ByVal body As Action)
-        Dim info = DirectCast(New ZaiBasicInfoDac().SelectInfo(context.JimushoID, context.Komonsaki.NaibuID), ZaiBasicInfoData)
-        Dim kept As Object() = {info.M_ZaiBasicInfo(0)("JigyobunruiHohoKbn"), info.M_ZaiBasicInfo(0)("BumonKanriShiyoKbn")}
-        Dim keptKbn As Object = Nothing
-        Using con = Connection.Create("Pap05DB")
-            con.Open()
-            Using cmd As New SqlClient.SqlCommand("SELECT JigyobunruiKbn FROM M_CmmKomonsakiInfo WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID", con)
-                cmd.Parameters.AddWithValue("@JimushoID", context.JimushoID)
-                cmd.Parameters.AddWithValue("@NaibuID", context.Komonsaki.NaibuID)
-                keptKbn = cmd.ExecuteScalar()
-            End Using
-        End Using
-        Try
-            SetJigyobunruiKbn(context, True)
-            info.M_ZaiBasicInfo(0)("JigyobunruiHohoKbn") = "1"
-            info.M_ZaiBasicInfo(0)("BumonKanriShiyoKbn") = True
-            Call New ZaiBasicInfoDac().UpdateInfo(info)
-            body()
-        Finally
-            SetJigyobunruiKbn(context, keptKbn)
-            info = DirectCast(New ZaiBasicInfoDac().SelectInfo(context.JimushoID, context.Komonsaki.NaibuID), ZaiBasicInfoData)
-            info.M_ZaiBasicInfo(0)("JigyobunruiHohoKbn") = kept(0)
-            info.M_ZaiBasicInfo(0)("BumonKanriShiyoKbn") = kept(1)
-            Call New ZaiBasicInfoDac().UpdateInfo(info)
-        End Try
-    End Sub
-
-    Private Shared Sub SetJigyobunruiKbn(ByVal context As Jalnorex.Ixvorio.Framework.Data.UserContextData, ByVal value As Object)
-        Using con = Connection.Create("Pap05DB")
-            con.Open()
-            Using cmd As New SqlClient.SqlCommand("UPDATE M_CmmKomonsakiInfo SET JigyobunruiKbn = @JigyobunruiKbn WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID", con)
-                cmd.Parameters.AddWithValue("@JigyobunruiKbn", If(value, DBNull.Value))
-                cmd.Parameters.AddWithValue("@JimushoID", context.JimushoID)
-                cmd.Parameters.AddWithValue("@NaibuID", context.Komonsaki.NaibuID)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
+    Private Shared Sub WithBusinessKindsByDepartment(ByVal body As Action)
+        ClientSettings.Run({New Object() {"M_CmmKomonsakiInfo", "JigyobunruiKbn", True},
+                            New Object() {"M_ZaiBasicInfo", "JigyobunruiHohoKbn", "1"},
+                            New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}}, body)
     End Sub
 
     <Fact>
@@ -77,7 +43,7 @@ Public Class CMsBumonJigyoKbnInputTests
             Dim listed As Boolean = False
             Dim shown As Integer = 0
             Dim job As New BMenuJob(Function(f) False)
-            WithBusinessKindsByDepartment(context, Sub() job.Run("mnuMsBumonJigyoKbnInput", Sub(frm)
+            WithBusinessKindsByDepartment(Sub() job.Run("mnuMsBumonJigyoKbnInput", Sub(frm)
                                                                                                Dim list = DirectCast(frm.Controls.Find("dgdCmmKomonsakiBumonInfo", True)(0), JalnorexMultiRowSheetEx)
                                                                                                shown = list.MaxMRows
                                                                                                Dim r As Integer = Enumerable.Range(0, list.MaxMRows).Where(Function(i) Convert.ToString(list.GetDBValue(New MPosition(i, 0, 0))) = "9396").DefaultIfEmpty(-1).First()

@@ -1,6 +1,4 @@
-Imports System.Data.SqlClient
 Imports System.IO
-Imports Jalnorex.Ixvorio.Framework.DataAccess
 Imports Jalnorex.Ixvorio.Zai.Fw.Data
 Imports Jalnorex.Ixvorio.Zai.Fw.DataAccess
 Imports Jalnorex.Ixvorio.Zai.Fw.UI
@@ -34,10 +32,9 @@ Public Class CShJigyokubunbetsuOutputTests
                                     DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
                                     Return True
                                 End Function)
-        Dim classified As Object = Nothing
+        Dim businessKinds As Object()() = {New Object() {"M_CmmKomonsakiInfo", "JigyobunruiKbn", True}}
+        Dim classified As Object() = ClientSettings.Switch(businessKinds)
         Try
-            classified = Exec("SELECT JigyobunruiKbn FROM M_CmmKomonsakiInfo WHERE JimushoID = '0001' AND NaibuID = 1")
-            Exec("UPDATE M_CmmKomonsakiInfo SET JigyobunruiKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1")
             Call New ZaiShiwakeDenpyoDac().InsertInfo(ds, UserID:="zai01")
             job.Run("mnuShJigyokubunbetsuOutput", Sub(screen)
                                                       DirectCast(screen.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 5
@@ -46,7 +43,7 @@ Public Class CShJigyokubunbetsuOutputTests
                                                   End Sub)
         Finally
             Call New ZaiShiwakeDenpyoDac().DeleteInfo("0001", 1, 9931)
-            If classified IsNot Nothing Then Exec("UPDATE M_CmmKomonsakiInfo SET JigyobunruiKbn = @p0 WHERE JimushoID = '0001' AND NaibuID = 1", classified)
+            ClientSettings.Restore(businessKinds, classified)
         End Try
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
         ' Another test process on this machine may print the same statement into the shared folder meanwhile.
@@ -56,17 +53,5 @@ Public Class CShJigyokubunbetsuOutputTests
         Assert.Contains(printed, Function(p) File.ReadAllLines(p).SkipWhile(Function(l) Not l.EndsWith("KamokuName: 売上高")).
                                              TakeWhile(Function(l) Not l.Contains("KasenKbn")).Any(Function(l) l.EndsWith("ZeinukiKingaku1: 12,345")))
     End Sub
-
-    Private Shared Function Exec(ByVal sql As String, ParamArray values() As Object) As Object
-        Using con As SqlConnection = Connection.Create("Pap05DB")
-            con.Open()
-            Using cmd As New SqlCommand(sql, con)
-                For i As Integer = 0 To values.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i.ToString(), values(i))
-                Next
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
-    End Function
 
 End Class

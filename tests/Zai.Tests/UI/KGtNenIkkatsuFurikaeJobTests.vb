@@ -31,12 +31,9 @@ Public Class KGtNenIkkatsuFurikaeJobTests
                     If CInt(cmd.ExecuteScalar()) = 0 Then empty.Add(table)
                 End Using
             Next
-            Dim directDebit As Object
-            Using cmd As New SqlCommand("SELECT DirectDebitKbn FROM M_ZaiBasicInfo WHERE JimushoID = '0001' AND NaibuID = 1", con)
-                directDebit = cmd.ExecuteScalar()
-            End Using
+            Dim transfer As Object()() = {New Object() {"M_ZaiBasicInfo", "DirectDebitKbn", "2"}}
+            Dim directDebit As Object() = ClientSettings.Switch(transfer)
             Try
-                Exec(con, "UPDATE M_ZaiBasicInfo SET DirectDebitKbn = '2' WHERE JimushoID = '0001' AND NaibuID = 1")
                 Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 8, 2000, 4, 2000, 2000)",
                      Serial, New Date(2026, 6, 12))
                 job.Run("mnuGtNenIkkatsuFurikaeKeisan", Sub(screen)
@@ -47,7 +44,7 @@ Public Class KGtNenIkkatsuFurikaeJobTests
                     kari = cmd.ExecuteScalar()
                 End Using
             Finally
-                Exec(con, "UPDATE M_ZaiBasicInfo SET DirectDebitKbn = @p0 WHERE JimushoID = '0001' AND NaibuID = 1", directDebit)
+                ClientSettings.Restore(transfer, directDebit)
                 Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", Serial)
                 For Each table As String In empty
                     Exec(con, "DELETE FROM " & table & " WHERE JimushoID = '0001' AND NaibuID = 1")
