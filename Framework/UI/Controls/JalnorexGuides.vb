@@ -157,14 +157,14 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
         ''' <summary>
         ''' 入力欄の文字で前方一致する最初の行へ一覧の現在行を移します(isPrefixSearch)。
-        ''' 合う行がない、または入力欄が空のときは、取る行はありません
+        ''' 合う行がない、入力欄が空、または前方一致しないガイドのときは、取る行はありません(打った文字のままです)
         ''' </summary>
         Private Sub FollowTarget()
             Dim sheet As JalnorexSheetEx = DgdGuide
-            If sheet Is Nothing OrElse TargetControl Is Nothing OrElse Not isPrefixSearch Then Return
+            If sheet Is Nothing OrElse TargetControl Is Nothing Then Return
             Dim text As String = TargetControl.Text
             m_RowTaken = False
-            If text <> "" AndAlso GuideView.Table IsNot Nothing AndAlso DataIndexTargetCode >= 0 AndAlso DataIndexTargetCode < GuideView.Table.Columns.Count Then
+            If isPrefixSearch AndAlso text <> "" AndAlso GuideView.Table IsNot Nothing AndAlso DataIndexTargetCode >= 0 AndAlso DataIndexTargetCode < GuideView.Table.Columns.Count Then
                 ' 現在行が合えばそのまま(一覧で選んだ行のコードが入力欄に入ったとき)
                 Dim current As Integer = sheet.ActivePosition.Row
                 If current >= 0 AndAlso current < GuideView.Count AndAlso Convert.ToString(GuideView(current)(DataIndexTargetCode)).StartsWith(text, StringComparison.Ordinal) Then
@@ -254,14 +254,14 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
         ''' <summary>
         ''' ガイドを閉じます。表示中で一覧に現在行があれば、その行だけを持つデータを返します(なければ Nothing)。
-        ''' 入力欄に付く前方一致のガイドでは、その行が入力欄の文字に合う行か、一覧で選ばれた行のときだけです。
+        ''' 入力欄に付くガイドでは、その行が入力欄の文字に前方一致した行か、一覧で選ばれた行のときだけです。
         ''' </summary>
         Public Function DeleteGuide() As DataSet
             Dim result As DataSet = Nothing
             Dim sheet As JalnorexSheetEx = DgdGuide
             If sheet IsNot Nothing AndAlso m_GuideForm.Visible Then
                 Dim r As Integer = sheet.ActivePosition.Row
-                Dim follows As Boolean = TargetControl IsNot Nothing AndAlso isPrefixSearch
+                Dim follows As Boolean = TargetControl IsNot Nothing
                 If r >= 0 AndAlso r < GuideView.Count AndAlso (Not follows OrElse m_RowTaken OrElse r <> m_PlacedRow) Then
                     Dim table As DataTable = GuideView.Table.Clone()
                     table.ImportRow(GuideView(r).Row)
