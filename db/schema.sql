@@ -426,7 +426,7 @@ CREATE TABLE [M_FwkKomonsakiValue] (
 
 -- M_FwkMessage: columns from the SQL of FwkSettingDac.vb
 CREATE TABLE [M_FwkMessage] (
-    [MessageID] nvarchar(20) NULL,
+    [MessageID] nvarchar(100) NULL,
     [MessageTitle] nvarchar(100) NULL,
     [MessageContents] nvarchar(400) NULL,
     [RowVersion] timestamp,
@@ -434,16 +434,10 @@ CREATE TABLE [M_FwkMessage] (
     [LastUpdateTime] datetime NULL
 );
 
--- M_FwkMessageInfo: columns from the SQL of ZaiSpShiwakeDataImportResultDac.vb (037); the same
--- message master as M_FwkMessage above, under the name the project's own SQL reads
-CREATE TABLE [M_FwkMessageInfo] (
-    [MessageID] nvarchar(20) NULL,
-    [MessageTitle] nvarchar(100) NULL,
-    [MessageContents] nvarchar(400) NULL,
-    [RowVersion] timestamp,
-    [LastUpdateUserID] nvarchar(20) NULL,
-    [LastUpdateTime] datetime NULL
-);
+-- M_FwkMessageInfo: the message master M_FwkMessage above, under the name the SQL of
+-- ZaiSpShiwakeDataImportResultDac.vb (037) reads
+CREATE VIEW M_FwkMessageInfo AS
+SELECT MessageID, MessageTitle, MessageContents FROM M_FwkMessage;
 
 -- M_FwkOptionLicence: columns from the SQL of FwkSettingDac.vb
 CREATE TABLE [M_FwkOptionLicence] (

@@ -469,3 +469,8 @@ INSERT INTO M_ZaiKazeiKbnSettei (JimushoID, SearchKariYoso1, SearchKariShikibets
 -- db/routines.sql UP_ZaiShGetShohizeiErrCheck, each named by what the routine checks (no name stands in the code)
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 63, N'1', N'課税区分未登録', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 63, N'2', N'税率適用期間外', N'zai01', N'2026-04-01');
+
+-- ===== issue 17 (what every screen shows): the message master (M_FwkMessage, read by every message box through
+-- FwkMessageInfoLogic; {key} stands for the caller's parameter of that name), one short sentence per message ID the code
+-- shows, written from the ID's words and its caller's comment
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_CfKeisanKikanSettei2Time', N'', N'計算期間を {gg1}{yy1}年{mm1}月{dd1}日～{gg2}{yy2}年{mm2}月{dd2}日（{ki1}）から {gg3}{yy3}年{mm3}月{dd3}日～{gg4}{yy4}年{mm4}月{dd4}日（{ki2}）に変更します。よろしいですか？', N'zai01', N'2026-04-01');

@@ -50,24 +50,36 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
         ''' <summary>
         ''' メッセージID のメッセージ文を組み立てます。
-        ''' 引数は「置換キー, 値」の組で渡され、メッセージ文中の {キー} を値に置き換えます。
+        ''' 引数は「置換キー, 値」の組か MessageParameter(置換キーと値)で渡され、メッセージ文中の {キー} を値に置き換えます。
         ''' メッセージ文の登録がないときは、メッセージID と値を並べて表示します。
         ''' </summary>
         Public Shared Function BuildMessageText(ByVal messageID As String, ByVal args() As Object) As String
             Dim text As String = MessageCatalog.GetText(messageID)
             Dim values As New List(Of String)()
+            Dim pairs As New List(Of KeyValuePair(Of String, String))()
             If args IsNot Nothing Then
-                For i As Integer = 0 To args.Length - 1 Step 2
-                    Dim key As String = If(args(i), "").ToString()
-                    Dim value As String = If(i + 1 < args.Length AndAlso args(i + 1) IsNot Nothing, args(i + 1).ToString(), "")
-                    If key = "" AndAlso value = "" Then Continue For
-                    If text IsNot Nothing AndAlso key <> "" Then
-                        text = text.Replace("{" & key & "}", value)
-                    ElseIf value <> "" Then
-                        values.Add(If(key = "", value, key & "=" & value))
+                Dim i As Integer = 0
+                While i < args.Length
+                    Dim p As MessageParameter = TryCast(args(i), MessageParameter)
+                    If p IsNot Nothing Then
+                        pairs.Add(New KeyValuePair(Of String, String)(If(p.Parameter, ""), If(p.ChangeString, "")))
+                        i += 1
+                    Else
+                        pairs.Add(New KeyValuePair(Of String, String)(If(args(i), "").ToString(), If(i + 1 < args.Length AndAlso args(i + 1) IsNot Nothing, args(i + 1).ToString(), "")))
+                        i += 2
                     End If
-                Next
+                End While
             End If
+            For Each pair As KeyValuePair(Of String, String) In pairs
+                Dim key As String = pair.Key
+                Dim value As String = pair.Value
+                If key = "" AndAlso value = "" Then Continue For
+                If text IsNot Nothing AndAlso key <> "" Then
+                    text = text.Replace("{" & key & "}", value)
+                ElseIf value <> "" Then
+                    values.Add(If(key = "", value, key & "=" & value))
+                End If
+            Next
             If text Is Nothing Then
                 text = "[" & messageID & "]"
                 If values.Count > 0 Then text &= Environment.NewLine & String.Join(Environment.NewLine, values)
@@ -86,10 +98,6 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                 buttons = MessageBoxButtons.OK : icon = MessageBoxIcon.Error
             Else
                 buttons = MessageBoxButtons.OK : icon = MessageBoxIcon.Information
-            End If
-            Dim kind As MessageCatalog.Entry = MessageCatalog.GetEntry(messageID)
-            If kind IsNot Nothing Then
-                buttons = kind.Buttons : icon = kind.Icon
             End If
         End Sub
 
@@ -165,14 +173,9 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
         ''' <summary>
         ''' メッセージID のメッセージを表示し、MessageDialogResult2 で結果を返します。
-        ''' メッセージ固有の選択肢(Yes2 など)はメッセージ登録の選択肢で表示します。
         ''' </summary>
         Public Shared Function ShowMessage2(ByVal userContext As UserContextData, ByVal messageID As String, ByVal ParamArray args() As Object) As MessageDialogResult2
             Dim text As String = BuildMessageText(messageID, args)
-            Dim entry As MessageCatalog.Entry = MessageCatalog.GetEntry(messageID)
-            If entry IsNot Nothing AndAlso entry.Choices.Count > 0 Then
-                Return ChoiceDialog.Show(text, entry.Icon, entry.Choices)
-            End If
             Dim buttons As MessageBoxButtons
             Dim icon As MessageBoxIcon
             GetKind(messageID, buttons, icon)
@@ -420,67 +423,28 @@ Namespace Jalnorex.Ixvorio.Framework.UI
     End Class
 
     ''' <summary>
-    ''' メッセージID ごとのメッセージ文・ボタンの登録。
-    ''' プログラムのフォルダーの Messages.tsv(メッセージID・種類・文・選択肢、タブ区切り)から読み込みます。
-    ''' 種類は Err/Con/War/Inf、選択肢は「結果名=表示文字」を | で区切って並べます。
+    ''' メッセージID ごとのメッセージ文: メッセージマスタ(M_FwkMessage)の本文を FwkMessageInfoLogicGW で読みます
+    ''' (一度読んだ ID は覚えておきます)。
     ''' </summary>
     Public NotInheritable Class MessageCatalog
 
-        Public Class Entry
-            Public Property Text As String
-            Public Property Buttons As MessageBoxButtons = MessageBoxButtons.OK
-            Public Property Icon As MessageBoxIcon = MessageBoxIcon.Information
-            Public ReadOnly Property Choices As New List(Of KeyValuePair(Of MessageDialogResult2, String))()
-        End Class
-
-        Private Shared m_Entries As Dictionary(Of String, Entry)
+        Private Shared ReadOnly m_Texts As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
 
         Private Sub New()
         End Sub
 
-        Private Shared Function Load() As Dictionary(Of String, Entry)
-            If m_Entries IsNot Nothing Then Return m_Entries
-            Dim d As New Dictionary(Of String, Entry)(StringComparer.OrdinalIgnoreCase)
-            Dim path As String = System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Messages.tsv")
-            If System.IO.File.Exists(path) Then
-                For Each line As String In System.IO.File.ReadAllLines(path, Encoding.UTF8)
-                    If line.Trim() = "" OrElse line.StartsWith("#") Then Continue For
-                    Dim cols As String() = line.Split(ControlChars.Tab)
-                    If cols.Length < 3 Then Continue For
-                    Dim e As New Entry()
-                    e.Text = cols(2).Replace("\n", Environment.NewLine)
-                    Select Case cols(1).Trim().ToLowerInvariant()
-                        Case "err" : e.Buttons = MessageBoxButtons.OK : e.Icon = MessageBoxIcon.Error
-                        Case "con" : e.Buttons = MessageBoxButtons.YesNo : e.Icon = MessageBoxIcon.Question
-                        Case "war" : e.Buttons = MessageBoxButtons.OK : e.Icon = MessageBoxIcon.Warning
-                        Case Else : e.Buttons = MessageBoxButtons.OK : e.Icon = MessageBoxIcon.Information
-                    End Select
-                    If cols.Length >= 4 AndAlso cols(3).Trim() <> "" Then
-                        For Each c As String In cols(3).Split("|"c)
-                            Dim kv As String() = c.Split(New Char() {"="c}, 2)
-                            Dim r As MessageDialogResult2
-                            If kv.Length = 2 AndAlso [Enum].TryParse(kv(0).Trim(), True, r) Then
-                                e.Choices.Add(New KeyValuePair(Of MessageDialogResult2, String)(r, kv(1)))
-                            End If
-                        Next
-                    End If
-                    d(cols(0).Trim()) = e
-                Next
-            End If
-            m_Entries = d
-            Return d
-        End Function
-
-        Public Shared Function GetEntry(ByVal messageID As String) As Entry
-            If messageID Is Nothing Then Return Nothing
-            Dim e As Entry = Nothing
-            Load().TryGetValue(messageID, e)
-            Return e
-        End Function
-
+        ''' <summary>メッセージID の本文(登録がなければ Nothing)</summary>
         Public Shared Function GetText(ByVal messageID As String) As String
-            Dim e As Entry = GetEntry(messageID)
-            Return If(e Is Nothing, Nothing, e.Text)
+            If String.IsNullOrEmpty(messageID) Then Return Nothing
+            SyncLock m_Texts
+                Dim text As String = Nothing
+                If m_Texts.TryGetValue(messageID, text) Then Return text
+                Dim info As MessageInfoData = New ServiceGateway.FwkMessageInfoLogicGW().GetMessageInfo(Nothing, messageID)
+                ' 登録のない ID は、本文がメッセージID のまま返ります
+                If info.MessageContents <> messageID Then text = info.MessageContents
+                m_Texts(messageID) = text
+                Return text
+            End SyncLock
         End Function
 
     End Class

@@ -38,4 +38,26 @@ Public Class U2AcrossScreensTests
         Assert.Equal({CObj(6D), CObj(6D)}, kept.ToArray())
     End Sub
 
+    ''' <summary>
+    ''' 08-31 calculation period, set once before (a period kind saved): F10 asks whether to change the period, its words
+    ''' from the message master with the dates and period names in place (the account-system question before it answered
+    ''' Yes, this one No: nothing is saved).
+    ''' </summary>
+    <Fact>
+    Public Sub AMessageShowsItsParameterValues()
+        Dim boxes As Integer = 0
+        Dim job As New BMenuJob(Function(f)
+                                    boxes += 1
+                                    Return If(boxes = 1, BMenuJob.Yes(f), BMenuJob.No(f))
+                                End Function)
+        CCfCashFlowOn.Run("1", Sub() job.Run("mnuCfKeisanKikanSettei", Sub(screen)
+                                                                          DirectCast(screen.Controls.Find("optKeisanKikankbn1", True)(0), RadioButton).Checked = True
+                                                                          BMenuJob.Press(screen, 10)
+                                                                      End Sub))
+        Dim asked As String = job.Messages.Single(Function(m) m.Contains("計算期間を"))
+        Assert.DoesNotContain("MessageParameter", asked)
+        Assert.DoesNotContain("{", asked)
+        Assert.Contains("年 4月 1日～", asked)
+    End Sub
+
 End Class
