@@ -207,6 +207,10 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
                     AddHandler print.Click, Sub(sender As Object, e As EventArgs) document.Print(False, False)
                     frm.Controls.Add(print)
                 End If
+                ' 閉じるボタン(Esc も同じ): 枠のない表示でも画面を閉じられるように
+                Dim close As New Button() With {.Name = "btnClose", .Text = "閉じる", .Dock = DockStyle.Bottom, .DialogResult = DialogResult.Cancel}
+                frm.Controls.Add(close)
+                frm.CancelButton = close
                 frm.ShowDialog()
             End Using
         End Sub

@@ -136,7 +136,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         End Sub
 
         Private Sub LayoutButtons()
-            If m_Buttons(0) Is Nothing Then Return
+            If m_Buttons(11) Is Nothing Then Return
             Dim gap As Integer = 8
             Dim w As Integer = Math.Max(20, (Me.ClientSize.Width - gap * 4 - 4) \ 12)
             Dim x As Integer = 2
@@ -160,6 +160,12 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
         Protected Overrides Sub OnResize(e As EventArgs)
             MyBase.OnResize(e)
+            LayoutButtons()
+        End Sub
+
+        ''' <summary>画面がフォントに合わせて拡大したときも、キーはこの領域の幅に並べ直します(拡大はキーの位置も広げます)</summary>
+        Protected Overrides Sub OnLayout(e As LayoutEventArgs)
+            MyBase.OnLayout(e)
             LayoutButtons()
         End Sub
 

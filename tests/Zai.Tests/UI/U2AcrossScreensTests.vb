@@ -1,3 +1,5 @@
+Imports System.Data.SqlClient
+Imports Jalnorex.Ixvorio.Framework.DataAccess
 Imports Jalnorex.Ixvorio.Framework.UI
 Imports Jalnorex.Ixvorio.Zai.Fw.UI
 
@@ -36,6 +38,61 @@ Public Class U2AcrossScreensTests
                                         End Sub)
         Assert.True(popup)
         Assert.Equal({CObj(6D), CObj(6D)}, kept.ToArray())
+    End Sub
+
+    ''' <summary>
+    ''' The function-key bar fits its form: on the menu and on a screen the menu opens (02-37 daily total, scaled to its
+    ''' font as the menu is), every key lies inside the bar and the bar inside the form's client area.
+    ''' </summary>
+    <Fact>
+    Public Sub TheFunctionKeysLieInsideTheForm()
+        Dim outside As New List(Of String)()
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuSwNikkeiHyo", Sub(screen)
+                                      For Each form As Form In {screen, Application.OpenForms.OfType(Of frmZaiFwMenu)().Single()}
+                                          Dim bar As Control = form.Controls.Find("uclBaseFunction", True).First()
+                                          Dim area As Drawing.Rectangle = form.RectangleToScreen(form.ClientRectangle)
+                                          For Each key As Control In bar.Controls
+                                              Dim r As Drawing.Rectangle = key.RectangleToScreen(key.ClientRectangle)
+                                              If Not area.Contains(r) OrElse Not bar.RectangleToScreen(bar.ClientRectangle).Contains(r) Then outside.Add(form.Name & " " & key.Name & " " & r.ToString() & " in " & area.ToString())
+                                          Next
+                                      Next
+                                  End Sub)
+        Assert.True(outside.Count = 0, String.Join(Environment.NewLine, outside))
+    End Sub
+
+    ''' <summary>02-35 check list previewed for a month with a voucher: the preview window closes by its own button.</summary>
+    <Fact>
+    Public Sub ThePreviewClosesByItsButton()
+        Dim preview As Form = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    Dim close As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "閉じる")
+                                    If close Is Nothing Then Return False
+                                    preview = f
+                                    close.PerformClick()
+                                    Return True
+                                End Function)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Using cmd As New SqlCommand("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 99171, 0, '0', @p0, 1, 1700, 5, 1700, 1700)", con)
+                cmd.Parameters.AddWithValue("@p0", New Date(2026, 5, 17))
+                cmd.ExecuteNonQuery()
+            End Using
+            Try
+                job.Run("mnuSwCheckListOutput", Sub(screen)
+                                                    For Each name As String In {"uclOutputFromMonth", "uclOutputToMonth"}
+                                                        TypeInto(screen.Controls.Find(name, True).Single().Controls.Find("txtTsukiAppoint", True).Single(), "5")
+                                                    Next
+                                                    BMenuJob.Press(screen, 9)
+                                                End Sub)
+            Finally
+                Using cmd As New SqlCommand("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99171", con)
+                    cmd.ExecuteNonQuery()
+                End Using
+            End Try
+        End Using
+        Assert.True(preview IsNot Nothing, String.Join(" | ", job.Messages.Concat(job.Errors)))
+        Assert.True(preview.IsDisposed)
     End Sub
 
     ''' <summary>
