@@ -175,14 +175,14 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
 
             ' 出力種類
             Me.pnlOutputShurui.Name = "pnlOutputShurui"
-            Me.pnlOutputShurui.Location = New System.Drawing.Point(540, 90)
-            Me.pnlOutputShurui.Size = New System.Drawing.Size(460, 60)
+            Me.pnlOutputShurui.Location = New System.Drawing.Point(5, 142)
+            Me.pnlOutputShurui.Size = New System.Drawing.Size(480, 28)
             SetLabel(Me.lblOutput, "lblOutput", "出力", 0, 5)
             SetLabel(Me.lblOutputColon, "lblOutputColon", "：", 60, 5)
             SetOption(Me.optPreview, "optPreview", "プレビュー", 80, 5)
             SetOption(Me.optPrintOut, "optPrintOut", "印刷", 200, 5)
             SetOption(Me.optPdf, "optPdf", "PDF", 300, 5)
-            SetOption(Me.optExcel, "optExcel", "Excel", 380, 5)
+            SetOption(Me.optExcel, "optExcel", "Excel", 400, 5)
             SetOption(Me.optDirectPrintA3, "optDirectPrintA3", "A3印刷", 200, 32)
             Me.optDirectPrintA3.Visible = False
             Me.optExcel.Visible = False
@@ -228,13 +228,18 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
             Me.optSinglePage.Checked = True
             Me.JalnorexPanel1.Controls.AddRange(New Control() {Me.lblMultiPage, Me.lblMultiPageColon, Me.optSinglePage, Me.optMultiPage})
 
-            ' 派生画面の条件欄
+            ' 帳票一覧: 右の列の上に置く台紙。最初のコントロールが帳票一覧のシートを持つブック(060
+            ' frmZaiBmHaifuritsuOutput が Controls(0) の ActiveSheet を読みます)で、高さは派生画面が帳票の数に合わせ、
+            ' 派生画面はその下と左の列に自分の欄を置きます
             Me.JalnorexPanel2.Name = "JalnorexPanel2"
-            Me.JalnorexPanel2.Location = New System.Drawing.Point(8, 90)
+            Me.JalnorexPanel2.Location = New System.Drawing.Point(488, 80)
             Me.JalnorexPanel2.Size = New System.Drawing.Size(524, 485)
+            Me.JalnorexPanel2.Controls.Add(New GrapeCity.Win.ElTabelle.WorkBook() With {.Name = "bkReportList", .Dock = DockStyle.Fill})
+            ' 印刷項目の枠(PrintItemVisible)
             Me.JalnorexGroupBox1.Name = "JalnorexGroupBox1"
             Me.JalnorexGroupBox1.Location = New System.Drawing.Point(540, 320)
             Me.JalnorexGroupBox1.Size = New System.Drawing.Size(460, 100)
+            Me.JalnorexGroupBox1.Visible = False
             Me.shtReportList.Name = "shtReportList"
             Me.shtReportList.Dock = DockStyle.Fill
             Me.shtReportList.MaxRows = 0
@@ -249,7 +254,7 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
                 Me.shtReportList.Columns(hidden).Hidden = True
             Next
             Me.shtReportList.Columns(ColumnShurui.ReportName).Width = 200
-            Me.JalnorexGroupBox1.Controls.Add(Me.shtReportList)
+            Me.JalnorexPanel2.Controls(0).Controls.Add(Me.shtReportList)
             Me.btnAllSelect.Name = "btnAllSelect"
             Me.btnAllSelect.Text = "全選択"
             Me.btnAllSelect.Location = New System.Drawing.Point(540, 430)
@@ -600,7 +605,7 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
             End Set
         End Property
 
-        ''' <summary>印刷項目（帳票一覧）を表示する場合True</summary>
+        ''' <summary>印刷項目の枠を表示する場合True</summary>
         Public Property PrintItemVisible As Boolean
             Get
                 Return JalnorexGroupBox1.Visible

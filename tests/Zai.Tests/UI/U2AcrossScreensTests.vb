@@ -61,6 +61,37 @@ Public Class U2AcrossScreensTests
         Assert.True(outside.Count = 0, String.Join(Environment.NewLine, outside))
     End Sub
 
+    ''' <summary>The controls of a print screen that lie under another shown control (a sibling above it or above a container of it).</summary>
+    Private Shared Function Covered(screen As Form, names As String()) As IEnumerable(Of String)
+        Dim found As New List(Of String)()
+        For Each name As String In names
+            Dim c As Control = screen.Controls.Find(name, True).Single()
+            Do While c.Parent IsNot Nothing
+                Dim parent As Control = c.Parent
+                Dim me_ As Control = c
+                For Each above As Control In parent.Controls.Cast(Of Control)().TakeWhile(Function(x) x IsNot me_)
+                    If above.Visible AndAlso above.Bounds.IntersectsWith(me_.Bounds) Then found.Add(name & " under " & above.Name)
+                Next
+                c = parent
+            Loop
+        Next
+        Return found
+    End Function
+
+    ''' <summary>
+    ''' Print screens show every control of their Designer: 02-54's month and option rows are not under an empty panel,
+    ''' and the report list (帳票名/部数) of 02-54 and 02-35 is not under the screens' own groups.
+    ''' </summary>
+    <Fact>
+    Public Sub PrintScreensCoverNoneOfTheirControls()
+        Dim under As New List(Of String)()
+        For Each job In {Tuple.Create("mnuGtShisanhyoOutput", {"uclFromOutputMonthID", "optOutputKbn0", "optKingakuTanni0", "shtReportList"}),
+                         Tuple.Create("mnuSwCheckListOutput", {"uclOutputFromMonth", "shtReportList"})}
+            Call New BMenuJob(Function(f) False).Run(job.Item1, Sub(screen) under.AddRange(Covered(screen, job.Item2)))
+        Next
+        Assert.True(under.Count = 0, String.Join(", ", under))
+    End Sub
+
     ''' <summary>02-35 check list previewed for a month with a voucher: the preview window closes by its own button.</summary>
     <Fact>
     Public Sub ThePreviewClosesByItsButton()
