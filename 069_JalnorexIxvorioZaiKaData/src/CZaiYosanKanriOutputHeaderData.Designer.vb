@@ -525,7 +525,7 @@ Partial Public Class CZaiYosanKanriOutputHeaderData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiYosanKanriOutputHeaderRow(ByVal TogetsuEigyoNinzu As Decimal, ByVal TogetsuSeizoNinzu As Decimal, ByVal RuikeiEigyoNinzu As String, ByVal RuikeiSeizoNinzu As String, ByVal Tsukisu As Integer, ByVal ShoTitle As String, ByVal FromJigyoNendoGGG As String, ByVal FromJigyoNendoYY As Integer, ByVal FromJigyoNendoMM As Integer, ByVal FromJigyoNendoDD As Integer, ByVal ToJigyoNendoGGG As String, ByVal ToJigyoNendoYY As Integer, ByVal ToJigyoNendoMM As Integer, ByVal ToJigyoNendoDD As Integer, ByVal KessanDateGGG As String, ByVal KessanDateYY As String, ByVal KessanDateMM As String, ByVal Tanni As String) As C_ZaiYosanKanriOutputHeaderRow
+        Public Overloads Function AddC_ZaiYosanKanriOutputHeaderRow(ByVal TogetsuEigyoNinzu As Decimal, ByVal TogetsuSeizoNinzu As Decimal, ByVal RuikeiEigyoNinzu As Decimal, ByVal RuikeiSeizoNinzu As Decimal, ByVal Tsukisu As Integer, ByVal ShoTitle As String, ByVal FromJigyoNendoGGG As String, ByVal FromJigyoNendoYY As Integer, ByVal FromJigyoNendoMM As Integer, ByVal FromJigyoNendoDD As Integer, ByVal ToJigyoNendoGGG As String, ByVal ToJigyoNendoYY As Integer, ByVal ToJigyoNendoMM As Integer, ByVal ToJigyoNendoDD As Integer, ByVal KessanDateGGG As String, ByVal KessanDateYY As String, ByVal KessanDateMM As String, ByVal Tanni As String) As C_ZaiYosanKanriOutputHeaderRow
             Dim rowC_ZaiYosanKanriOutputHeaderRow As C_ZaiYosanKanriOutputHeaderRow = CType(Me.NewRow,C_ZaiYosanKanriOutputHeaderRow)
             Dim columnValuesArray() As Object = New Object() {TogetsuEigyoNinzu, TogetsuSeizoNinzu, RuikeiEigyoNinzu, RuikeiSeizoNinzu, Tsukisu, ShoTitle, FromJigyoNendoGGG, FromJigyoNendoYY, FromJigyoNendoMM, FromJigyoNendoDD, ToJigyoNendoGGG, ToJigyoNendoYY, ToJigyoNendoMM, ToJigyoNendoDD, KessanDateGGG, KessanDateYY, KessanDateMM, Tanni}
             rowC_ZaiYosanKanriOutputHeaderRow.ItemArray = columnValuesArray
@@ -577,9 +577,9 @@ Partial Public Class CZaiYosanKanriOutputHeaderData
             MyBase.Columns.Add(Me.columnTogetsuEigyoNinzu)
             Me.columnTogetsuSeizoNinzu = New Global.System.Data.DataColumn("TogetsuSeizoNinzu", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTogetsuSeizoNinzu)
-            Me.columnRuikeiEigyoNinzu = New Global.System.Data.DataColumn("RuikeiEigyoNinzu", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnRuikeiEigyoNinzu = New Global.System.Data.DataColumn("RuikeiEigyoNinzu", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRuikeiEigyoNinzu)
-            Me.columnRuikeiSeizoNinzu = New Global.System.Data.DataColumn("RuikeiSeizoNinzu", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnRuikeiSeizoNinzu = New Global.System.Data.DataColumn("RuikeiSeizoNinzu", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRuikeiSeizoNinzu)
             Me.columnTsukisu = New Global.System.Data.DataColumn("Tsukisu", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsukisu)
@@ -808,10 +808,10 @@ Partial Public Class CZaiYosanKanriOutputHeaderData
             End Set
         End Property
         
-        Public Property RuikeiEigyoNinzu() As String
+        Public Property RuikeiEigyoNinzu() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiYosanKanriOutputHeader.RuikeiEigyoNinzuColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiYosanKanriOutputHeader.RuikeiEigyoNinzuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiYosanKanriOutputHeader' にある列 'RuikeiEigyoNinzu' の値は DBNull です。", e)
                 End Try
@@ -832,10 +832,10 @@ Partial Public Class CZaiYosanKanriOutputHeaderData
             End Set
         End Property
         
-        Public Property RuikeiSeizoNinzu() As String
+        Public Property RuikeiSeizoNinzu() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiYosanKanriOutputHeader.RuikeiSeizoNinzuColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiYosanKanriOutputHeader.RuikeiSeizoNinzuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiYosanKanriOutputHeader' にある列 'RuikeiSeizoNinzu' の値は DBNull です。", e)
                 End Try
