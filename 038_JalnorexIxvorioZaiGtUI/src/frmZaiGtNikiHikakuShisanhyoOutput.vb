@@ -75,7 +75,7 @@ Partial Public Class frmZaiGtNikiHikakuShisanhyoOutput
     ''' F9キー押下時の処理
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub frmZaiGtNikiHikakuShisanhyoOutput_F9KeyDown() Handles Me.F9KeyDown
+    Protected Overridable Sub frmZaiGtNikiHikakuShisanhyoOutput_F9KeyDown() Handles Me.F9KeyDown
         Try
             ' Validate returns False when a control's validation fails. In that case nothing is
             ' checked or built.
@@ -563,7 +563,7 @@ Partial Public Class frmZaiGtNikiHikakuShisanhyoOutput
     ''' </summary>
     ''' <returns>整合性チェックの結果（Boolean)</returns>
     ''' <remarks></remarks>
-    Private Function IsValidForm() As Boolean
+    Protected Function IsValidForm() As Boolean
         Me.uclFromOutputMonth.ClearError()
         Me.uclToOutputMonth.ClearError()
 

@@ -46,8 +46,6 @@ Public Class MenuJobTests
         "mnuFtSmartStorageMapping5: not offered: the shared-import page (btnMenu11) needs the VerR06 option licence (frmZaiFwMenu.8.vb:603-607), which the seed doesn't grant",
         "mnuFtZaimPortal: a web page, not a screen: the settings point it at the local stand-in, then YurikagoUtil.ShowWeb hands the address to the system browser, which this machine lacks (""Cannot find the specified file"")",
         "mnuFtZaimRenkei: [Zai_Err_BankNotGetDataRenkeiSettei]: the client has no fintech company ID (M_FwkKomonsakiValue.CorporateID), and no value for one stands in the code",
-        "mnuGtNikiHikakuSonnekiOutput: no part holds frmZaiGtNikiHikakuSonnekiOutput (only its 058 output-style page is here)",
-        "mnuGtNikiHikakuTaishakuOutput: no part holds frmZaiGtNikiHikakuTaishakuOutput (only its 058 output-style page is here)",
         "mnuKb2BsPlKosei: no part holds frmZaiKb2BsPlKosei (Zai.Kb2.UI.dll, which 083 and 055 create by name; only its 058 output-style page is here)",
         "mnuKb2GokiUriageRiekiKankei: no part holds frmZaiKb2GokiUriageRiekiKankei (Zai.Kb2.UI.dll, which 083 and 055 create by name; only its 058 output-style page is here)",
         "mnuKb2GyosekiSuii: no part holds frmZaiKb2GyosekiSuii (Zai.Kb2.UI.dll, which 083 and 055 create by name; only its 058 output-style page is here)",
