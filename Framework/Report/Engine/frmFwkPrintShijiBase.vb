@@ -504,16 +504,19 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
             End Set
         End Property
 
-        ''' <summary>帳票一覧の編集クラス名 className の行に、提出用・控用・事務所控・重面・その他1・その他2 の部数を設定します(行がなければ何もしません)</summary>
-        Public Sub SetBusu(ByVal className As String, ByVal teishutsu As Integer, ByVal hikae As Integer, ByVal jimushoHikae As Integer,
-                           ByVal jumen As Integer, ByVal etc1 As Integer, ByVal etc2 As Integer)
+        ''' <summary>
+        ''' 帳票一覧の編集クラス名 className の行に、提出用・控用・部数(その他1)・事務所控・重面・その他2 の部数を設定します
+        ''' (行がなければ何もしません)。3 番目は一覧の部数の列です(072 frmZaiShKeisanOutput が帳票ごとの部数をそこに渡します)
+        ''' </summary>
+        Public Sub SetBusu(ByVal className As String, ByVal teishutsu As Integer, ByVal hikae As Integer, ByVal busu As Integer,
+                           ByVal jimushoHikae As Integer, ByVal jumen As Integer, ByVal etc2 As Integer)
             Dim row As Integer = FindReportListRow(className)
             If row < 0 Then Return
             ReportListSheet(row, ColumnShurui.Teishutsu) = teishutsu
             ReportListSheet(row, ColumnShurui.Hikae) = hikae
+            ReportListSheet(row, ColumnShurui.Etc1) = busu
             ReportListSheet(row, ColumnShurui.JimushoHikae) = jimushoHikae
             ReportListSheet(row, ColumnShurui.Jumen) = jumen
-            ReportListSheet(row, ColumnShurui.Etc1) = etc1
             ReportListSheet(row, ColumnShurui.Etc2) = etc2
         End Sub
 

@@ -92,6 +92,22 @@ Public Class U2AcrossScreensTests
         Assert.True(under.Count = 0, String.Join(", ", under))
     End Sub
 
+    ''' <summary>
+    ''' The report list of print screens names their reports in words, one copy each: 04-53 annual daily totals (the list's
+    ''' own default), 03-32 consumption-tax breakdown (the copies its Load sets) and 02-35 check list.
+    ''' </summary>
+    <Fact>
+    Public Sub PrintScreensListTheirReportsInWords()
+        Dim listed As New List(Of String)()
+        For Each menuID As String In {"mnuHjNenkanShukeiOutput", "mnuShKeisanOutput", "mnuSwCheckListOutput"}
+            Call New BMenuJob(Function(f) False).Run(menuID, Sub(screen)
+                                                                 Dim list = DirectCast(screen.Controls.Find("shtReportList", True).Single(), GrapeCity.Win.ElTabelle.Sheet)
+                                                                 listed.Add(list(2, 0).Text & "/" & list(8, 0).Text)
+                                                             End Sub)
+        Next
+        Assert.Equal({"年間日別集計表/1", "消費税計算内訳表(課税標準額)/1", "仕訳チェックリスト/1"}, listed.ToArray())
+    End Sub
+
     ''' <summary>02-35 check list previewed for a month with a voucher: the preview window closes by its own button.</summary>
     <Fact>
     Public Sub ThePreviewClosesByItsButton()
