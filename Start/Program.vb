@@ -20,6 +20,12 @@ Public Module Program
     ''' 設定の事務所・ユーザー・顧問先でサインインし、メインメニューを作成する
     ''' </summary>
     Public Function CreateMenu() As frmZaiFwMenu
+        ' 日本語の日付・曜日・金額の書式で動きます(この後に作るスレッドも)
+        Dim japanese As New System.Globalization.CultureInfo("ja-JP")
+        System.Globalization.CultureInfo.DefaultThreadCurrentCulture = japanese
+        System.Globalization.CultureInfo.DefaultThreadCurrentUICulture = japanese
+        System.Threading.Thread.CurrentThread.CurrentCulture = japanese
+        System.Threading.Thread.CurrentThread.CurrentUICulture = japanese
         If ConfigurationManager.ConnectionStrings("Pap05DB") Is Nothing Then
             Throw New ConfigurationErrorsException("接続文字列 Pap05DB が設定されていません。")
         End If

@@ -272,7 +272,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                 Dim l As New LinkLabel()
                 l.AutoSize = False
                 l.Tag = i + 1
-                l.TextAlign = ContentAlignment.MiddleLeft
+                ' 上寄せの文字を LayoutLinks が領域の縦の中ほどに置きます(Mono の LinkLabel は中央寄せのリンクを描きません)
+                l.TextAlign = ContentAlignment.TopLeft
                 AddHandler l.LinkClicked, AddressOf Link_Clicked
                 m_Links(i) = l
                 Me.Controls.Add(l)
@@ -286,14 +287,17 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         End Sub
 
         Private Sub LayoutLinks()
+            If m_Links(3) Is Nothing Then Return
             Dim w As Integer = Math.Max(10, Me.ClientSize.Width \ 4)
+            Dim h As Integer = Math.Min(Me.ClientSize.Height, Me.Font.Height + 4)
             For i As Integer = 0 To 3
-                m_Links(i).SetBounds(i * w, 0, w, Me.ClientSize.Height)
+                m_Links(i).SetBounds(i * w, (Me.ClientSize.Height - h) \ 2, w, h)
             Next
         End Sub
 
-        Protected Overrides Sub OnResize(e As EventArgs)
-            MyBase.OnResize(e)
+        ''' <summary>画面がフォントに合わせて拡大したあとも、リンクをこの領域に並べ直します</summary>
+        Protected Overrides Sub OnLayout(e As LayoutEventArgs)
+            MyBase.OnLayout(e)
             LayoutLinks()
         End Sub
 

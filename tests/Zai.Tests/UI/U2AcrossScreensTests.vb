@@ -108,6 +108,31 @@ Public Class U2AcrossScreensTests
         Assert.Equal({"年間日別集計表/1", "消費税計算内訳表(課税標準額)/1", "仕訳チェックリスト/1"}, listed.ToArray())
     End Sub
 
+    ''' <summary>
+    ''' Words, not identifiers, in the program's Japanese: the menu's button 02-37 and its bottom links inside their panel,
+    ''' the journal screen's (02-31) menu bar, a message box (04-53 printed with no month), and the weekday of a date.
+    ''' </summary>
+    <Fact>
+    Public Sub TheMenuTheJournalScreenAndMessagesShowWords()
+        Dim seen As New List(Of String)()
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuSwShiwakeInput", Sub(screen)
+                                         Dim menu As frmZaiFwMenu = Application.OpenForms.OfType(Of frmZaiFwMenu)().Single()
+                                         seen.Add(BMenuJob.OwnButton(menu, "mnuSwNikkeiHyo", Nothing).Text)
+                                         Dim help As Control = menu.Controls.Find("JalnorexQuickHelp1", True).Single()
+                                         seen.Add(String.Join(",", help.Controls.Cast(Of Control)().Where(Function(l) help.ClientRectangle.Contains(l.Bounds)).Select(Function(l) l.Text)))
+                                         seen.Add(String.Join(",", screen.Menu.MenuItems.Cast(Of MenuItem)().Take(3).Select(Function(i) i.Text)))
+                                         seen.Add(WeekdayName(Weekday(New Date(2026, 4, 10))))
+                                     End Sub)
+        Dim printing As New BMenuJob(Function(f) False)
+        printing.Run("mnuHjNenkanShukeiOutput", Sub(screen)
+                                                    DirectCast(screen.Controls.Find("uclOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = Nothing
+                                                    BMenuJob.Press(screen, 9)
+                                                End Sub)
+        seen.Add(printing.Messages.FirstOrDefault())
+        Assert.Equal({"37 日計表作成", "システムの特徴,処理の流れ,出力帳表サンプル,Ｑ＆Ａ", "表示,会計チェック,登録・訂正", "金曜日", "OK 月の範囲が正しくありません。"}, seen.ToArray())
+    End Sub
+
     ''' <summary>02-35 check list previewed for a month with a voucher: the preview window closes by its own button.</summary>
     <Fact>
     Public Sub ThePreviewClosesByItsButton()
