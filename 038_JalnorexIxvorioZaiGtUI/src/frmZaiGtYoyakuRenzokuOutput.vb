@@ -1645,10 +1645,10 @@ Public Class frmZaiGtYoyakuRenzokuOutput
     ''' <remarks></remarks>
     Private Function CreateInstanceGraphData(ByVal dataClassName As String) As ZaiKb2GraphBaseData
         Dim graphData As ZaiKb2GraphBaseData = Nothing
-        ' Names are matched against full type names in Jalnorex.Ixvorio.Zai.Kb2.Data. A name
+        ' Names are matched against full type names in Jalnorex.Ixvorio.Zai.Kb.Data. A name
         ' with no branch below returns Nothing, so each new graph data class needs its own
         ' branch here.
-        Dim fullClassName As String = "Jalnorex.Ixvorio.Zai.Kb2.Data." & dataClassName
+        Dim fullClassName As String = "Jalnorex.Ixvorio.Zai.Kb.Data." & dataClassName
 
         If fullClassName = GetType(ZaiKb2HikakuSonnekiBunkitenData).ToString() Then
             graphData = New ZaiKb2HikakuSonnekiBunkitenData

@@ -956,7 +956,7 @@ Public Partial Class frmZaiKbKeieiBunsekiOutput
         Dim gd As ZaiKb2GraphBaseData = Nothing
         ' The namespace prefix is added to the short name so it can be compared with each type's
         ' full name. A name not listed here returns Nothing.
-        Select Case "Jalnorex.Ixvorio.Zai.Kb2.Data." & dataClassName
+        Select Case "Jalnorex.Ixvorio.Zai.Kb.Data." & dataClassName
             ' Type.ToString gives the namespace-qualified name, so a data class only matches if it
             ' lives in that namespace.
             Case GetType(ZaiKb2HikakuSonnekiBunkitenData).ToString

@@ -1,0 +1,93 @@
+Imports System.IO
+Imports System.Text.RegularExpressions
+Imports Jalnorex.Ixvorio.Zai.Fw.UI
+
+''' <summary>
+''' The eight graph screens of page 06 (Kb2UI, Zai.Kb2.UI.dll): the menu button opens the screen, September typed and F9
+''' draw the chart from the two-period statements' lines, F10 opens the print screen, where PDF and F9 print the graph's
+''' report (075) with the chart image and the sale of September (110,000) the basic check's test writes.
+''' </summary>
+<Collection("Database")>
+Public Class Kb2GraphJobTests
+
+    <Theory>
+    <InlineData("mnuKb2HikakuSonnekiBunkiten", "ZaiKbHikakuSonnekiBunkitenOutputEdit")>
+    <InlineData("mnuKb2GyosekiSuii", "ZaiKbGyosekiSuiiOutputEdit")>
+    <InlineData("mnuKb2BsPlKosei", "ZaiKbBsPlKoseiOutputEdit")>
+    <InlineData("mnuKb2SankiHikakuBsKosei", "ZaiKbSankiHikakuBsKoseiOutputEdit")>
+    <InlineData("mnuKb2SankiHikakuPlKosei", "ZaiKbSankiHikakuPlKoseiOutputEdit")>
+    <InlineData("mnuKb2ZChart", "ZaiKbZChartOutputEdit")>
+    <InlineData("mnuKb2SankiTsukibetsu", "ZaiKbSankiTsukibetsuOutputEdit")>
+    <InlineData("mnuKb2GokiUriageRiekiKankei", "ZaiKbGokiUriageRiekiKankeiOutputEdit")>
+    Public Sub F9DrawsTheMonthsChartAndF10PrintsIt(menuID As String, editName As String)
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
+        Directory.CreateDirectory(dir)
+        Dim before As String() = Directory.GetFiles(dir, editName & "-*")
+        Dim drawn As Decimal = 0D
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiKb2GraphPrint" Then Return False
+                                    DirectCast(f.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                    BMenuJob.Press(f, 9)
+                                    Return False
+                                End Function)
+        KcBasicCheckJobTests.WithSales(Sub() job.Run(menuID, Sub(screen)
+                                                                 DirectCast(screen.Controls.Find("uclShiteiTsuki", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 9
+                                                                 BMenuJob.Press(screen, 9)
+                                                                 For Each chart As Object In Charts(screen)
+                                                                     For Each series As Object In DirectCast(chart.Series, IEnumerable)
+                                                                         For Each v As Decimal? In DirectCast(series.Values, Decimal?())
+                                                                             If v.HasValue Then drawn = Math.Max(drawn, v.Value)
+                                                                         Next
+                                                                     Next
+                                                                 Next
+                                                                 BMenuJob.Press(screen, 10)
+                                                             End Sub))
+        ' The reports log that the chart image is no metafile (Mono's GDI+ writes none) and print it as it is.
+        Dim errors = job.Errors.Where(Function(x) Not x.Contains("チャートイメージ補正エラー")).ToList()
+        Assert.True(errors.Count = 0, String.Join(Environment.NewLine, errors.Concat(job.Messages)))
+        Assert.True(drawn >= 100D, "the chart drew no figure of the sale: " & drawn)
+        Dim text As String = File.ReadAllText(Directory.GetFiles(dir, editName & "-*").Except(before).Single())
+        Assert.Matches("Image0\d: \S", text)
+        Assert.Contains("110,000", text)
+    End Sub
+
+    ''' <summary>The screen's charts</summary>
+    Private Shared Function Charts(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) If(c.GetType().Name = "ZaiKb2Chart", {c}, Charts(c)))
+    End Function
+
+End Class
+
+''' <summary>
+''' The management-analysis output (055 frmZaiKbKeieiBunsekiOutput, mnuKbKeieiBunsekiOutput) with two graphs chosen in its
+''' output style: September to September, PDF and F9 print both graphs' reports, each with the image the graph screen
+''' (created by name from Zai.Kb2.UI.dll, never shown) drew and the sale of September.
+''' </summary>
+<Collection("Database")>
+Public Class KbKeieiBunsekiGraphJobTests
+
+    <Fact>
+    Public Sub F9PrintsTheChosenGraphs()
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
+        Directory.CreateDirectory(dir)
+        Dim edits As String() = {"ZaiKbHikakuSonnekiBunkitenOutputEdit", "ZaiKbZChartOutputEdit"}
+        Dim before As String() = edits.SelectMany(Function(e) Directory.GetFiles(dir, e & "-*")).ToArray()
+        Dim style As Object()() = {New Object() {"M_ZaiOutputStyle", "KbBunkiGraphOutputKbn", True}, New Object() {"M_ZaiOutputStyle", "KbZchartGraphOutputKbn", True}}
+        Dim job As New BMenuJob(Function(f) False)
+        KcBasicCheckJobTests.WithSales(Sub() ClientSettings.Run(style, Sub() job.Run("mnuKbKeieiBunsekiOutput", Sub(screen)
+                                                                                                                For Each box As String In {"uclFromOutputMonth", "uclToOutputMonth"}
+                                                                                                                    DirectCast(screen.Controls.Find(box, True).Single(), ZaiFwTsukiAppointTextEditor).Value = 9
+                                                                                                                Next
+                                                                                                                DirectCast(screen.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                                                                                                BMenuJob.Press(screen, 9)
+                                                                                                            End Sub)))
+        Dim errors = job.Errors.Where(Function(x) Not x.Contains("チャートイメージ補正エラー")).ToList()
+        Assert.True(errors.Count = 0, String.Join(Environment.NewLine, errors.Concat(job.Messages)))
+        ' One print run: the graphs' pages in one file under the first report's name.
+        Dim text As String = File.ReadAllText(Directory.GetFiles(dir, edits(0) & "-*").Except(before).Single())
+        Assert.Contains("Report: " & edits(0), text)
+        Assert.Equal(3, Regex.Matches(text, "Image0\d: \S").Count)
+        Assert.Contains("110,000", text)
+    End Sub
+
+End Class
