@@ -273,14 +273,6 @@ INSERT INTO M_ZaiFintechInfo (JimushoID, NaibuID, ImageStorageType, HideImageKbn
 INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, LastUpdateTime) VALUES (N'GtNikiHikakuShisanhyo', N'ZaiGtNikiHikakuShisanhyoOutputEditControl', N'二期比較試算表', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, LastUpdateTime) VALUES (N'GtNikiHikakuSonneki', N'ZaiGtNikiHikakuSonnekiOutputEditControl', N'二期比較損益計算書', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, LastUpdateTime) VALUES (N'GtNikiHikakuTaishaku', N'ZaiGtNikiHikakuTaishakuOutputEditControl', N'二期比較貸借対照表', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, LastUpdateTime) VALUES (N'KbHikakuSonnekiBunkiten', N'ZaiKbHikakuSonnekiBunkitenOutputEdit', N'比較損益分岐点図', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, LastUpdateTime) VALUES (N'KbGyosekiSuii', N'ZaiKbGyosekiSuiiOutputEdit', N'業績推移図', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, LastUpdateTime) VALUES (N'KbBsPlKosei', N'ZaiKbBsPlKoseiOutputEdit', N'ＢＳ／ＰＬ構成図', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, LastUpdateTime) VALUES (N'KbSankiHikakuBsKosei', N'ZaiKbSankiHikakuBsKoseiOutputEdit', N'三期比較ＢＳ構成図', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, LastUpdateTime) VALUES (N'KbSankiHikakuPlKosei', N'ZaiKbSankiHikakuPlKoseiOutputEdit', N'三期比較ＰＬ構成図', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, LastUpdateTime) VALUES (N'KbZChart', N'ZaiKbZChartOutputEdit', N'比較Ｚチャート', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, LastUpdateTime) VALUES (N'KbSankiTsukibetsu', N'ZaiKbSankiTsukibetsuOutputEdit', N'三期月別図表', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, LastUpdateTime) VALUES (N'KbGokiUriageRiekiKankei', N'ZaiKbGokiUriageRiekiKankeiOutputEdit', N'五期売上・利益関係図表', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, LastUpdateTime) VALUES (N'GtRengetsuSonneki', N'ZaiGtRengetsuSonnekiOutputEditControl', N'連続損益計算書', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, LastUpdateTime) VALUES (N'GtRengetsuTaishaku', N'ZaiGtRengetsuTaishakuOutputEditControl', N'連続貸借対照表', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, LastUpdateTime) VALUES (N'GtMotocho', N'ZaiGtMotochoOutputEdit', N'総勘定元帳', N'zai01', N'2026-04-01');
