@@ -19,7 +19,7 @@ Public Class MenuJobTests
         "mnuBmNikiHikakuSonnekiOutput: not offered: its button needs the Ver27 option licence (frmZaiFwMenu.5.vb:310-365, :664-682), which the seed doesn't grant",
         "mnuBmRengetsuOutput: frmZaiBmRengetsuOutput.vb is left out of 060 (its GyoshuType Shuppan/ShahakuJuki codes stand nowhere in the code), so only the print base's Designer runs",
         "mnuBmSankiHikakuSonnekiOutput: not offered: its button needs the Ver27 option licence (frmZaiFwMenu.5.vb:310-365, :664-682), which the seed doesn't grant",
-        "mnuCmmMachineSetting: its M_ZaiMenuControl row names neither FormID nor MethodName: the menu-job list gives no screen, no part holds one and frmZaiFwMenu has no handler, so ButtonClick finds no method (NullReferenceException)",
+        "mnuCmmMachineSetting: no part holds frmCmmMachineSetting (the menu-job list names no screen for it and frmZaiFwMenu has no handler): the button gives the program's own answer for an absent screen",
         "mnuFtBankFileDataImport: not offered: its button needs the client's fintech contract and bank contract (frmZaiFwMenu.5.vb:798-810); the fintech stand-in grants none (stays in force)",
         "mnuFtBillOneFileImport: not offered: the shared-import page (btnMenu11) needs the VerR06 option licence (frmZaiFwMenu.8.vb:603-607), which the seed doesn't grant",
         "mnuFtBillOneFileMapping: not offered: the shared-import page (btnMenu11) needs the VerR06 option licence (frmZaiFwMenu.8.vb:603-607), which the seed doesn't grant",
