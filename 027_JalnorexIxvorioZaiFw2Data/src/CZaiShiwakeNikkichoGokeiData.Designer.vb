@@ -395,7 +395,7 @@ Partial Public Class CZaiShiwakeNikkichoGokeiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiGtShiwakeNikkichoGokeiRow(ByVal Title As String, ByVal GokeiName As String, ByVal Gokei As Decimal, ByVal HojyoMaisu As Integer, ByVal Renban As Integer) As C_ZaiGtShiwakeNikkichoGokeiRow
+        Public Overloads Function AddC_ZaiGtShiwakeNikkichoGokeiRow(ByVal Title As String, ByVal GokeiName As String, ByVal Gokei As Decimal, ByVal HojyoMaisu As String, ByVal Renban As Integer) As C_ZaiGtShiwakeNikkichoGokeiRow
             Dim rowC_ZaiGtShiwakeNikkichoGokeiRow As C_ZaiGtShiwakeNikkichoGokeiRow = CType(Me.NewRow,C_ZaiGtShiwakeNikkichoGokeiRow)
             Dim columnValuesArray() As Object = New Object() {Title, GokeiName, Gokei, HojyoMaisu, Renban}
             rowC_ZaiGtShiwakeNikkichoGokeiRow.ItemArray = columnValuesArray
@@ -436,7 +436,7 @@ Partial Public Class CZaiShiwakeNikkichoGokeiData
             MyBase.Columns.Add(Me.columnGokeiName)
             Me.columnGokei = New Global.System.Data.DataColumn("Gokei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGokei)
-            Me.columnHojyoMaisu = New Global.System.Data.DataColumn("HojyoMaisu", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnHojyoMaisu = New Global.System.Data.DataColumn("HojyoMaisu", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHojyoMaisu)
             Me.columnRenban = New Global.System.Data.DataColumn("Renban", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRenban)
@@ -663,10 +663,10 @@ Partial Public Class CZaiShiwakeNikkichoGokeiData
             End Set
         End Property
         
-        Public Property HojyoMaisu() As Integer
+        Public Property HojyoMaisu() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiGtShiwakeNikkichoGokei.HojyoMaisuColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiGtShiwakeNikkichoGokei.HojyoMaisuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiGtShiwakeNikkichoGokei' にある列 'HojyoMaisu' の値は DBNull です。", e)
                 End Try

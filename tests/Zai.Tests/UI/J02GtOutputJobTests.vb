@@ -1,0 +1,62 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports Jalnorex.Ixvorio.Framework.DataAccess
+Imports Jalnorex.Ixvorio.Zai.Fw.UI
+
+''' <summary>
+''' The month-end outputs of page 02 (仕訳入力・月次処理), each pressed on its own menu button with the months typed and
+''' PDF chosen, printed with F9: an April voucher of the test's own (普通預金 110,000 to 売上高, its 11,000 tax kept in
+''' the voucher) shows in the printed report. The voucher is removed at the end.
+''' </summary>
+<Collection("Database")>
+Public Class J02GtOutputJobTests
+
+    Private Const SerialNumber As Integer = 99021
+
+    ''' <summary>Presses the job's button, types April to April, chooses PDF and presses F9; the printed report's text.</summary>
+    Friend Shared Function Print(menuID As String, reportClass As String, Optional more As Action(Of Form) = Nothing) As (Errors As List(Of String), Messages As List(Of String), Text As String)
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
+        Directory.CreateDirectory(dir)
+        Dim before = Directory.GetFiles(dir)
+        Dim job As New BMenuJob(Function(f) False)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
+                          "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
+                          "VALUES ('0001', 1, @p0, 0, '0', 901, @p1, 2, 0, 110000, 110000, 0, 0, '0', '0', 0, '2', 5, 0, 110000, 110000, 11000, 0, '1', '5', 10, '1', 110000, N'J02売上', 0, 1)",
+                     SerialNumber, New Date(2026, 4, 10))
+                job.Run(menuID, Sub(screen)
+                                    DirectCast(screen.Controls.Find("uclFromMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                    DirectCast(screen.Controls.Find("uclToMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                    DirectCast(screen.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                    If more IsNot Nothing Then more(screen)
+                                    BMenuJob.Press(screen, 9)
+                                End Sub)
+            Finally
+                Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber)
+            End Try
+        End Using
+        Dim printed = Directory.GetFiles(dir, reportClass & "-*").Except(before).ToArray()
+        Return (job.Errors, job.Messages, If(printed.Length = 1, File.ReadAllText(printed(0)), Nothing))
+    End Function
+
+    <Fact>
+    Public Sub JournalDayBookPrintsTheVoucher()
+        Dim result = Print("mnuGtShiwakeNikkichoOutput", "ZaiGtShiwakeNikkichoOutputEdit")
+        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors))
+        Assert.NotNull(result.Text)
+        Assert.Contains("J02売上", result.Text)
+        Assert.Contains("110,000", result.Text)
+    End Sub
+
+    Friend Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)
+        Using cmd As New SqlCommand(sql, con)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i.ToString(), values(i))
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+End Class
