@@ -3564,7 +3564,9 @@ SELECT D.JimushoID, D.NaibuID, D.SerialNumber, D.DeleteKbn, D.KessanKbn, D.Naibu
 GO
 
 
--- UP_ZaiGtGetMotochoData: the ledger of the months @FromTsuki-@ToTsuki of the year @KiKbn (UF_ZaiFwGetTsukiInfo; month 13
+-- UP_ZaiGtGetMotochoData: the ledger of the months @FromTsuki-@ToTsuki of the year @KiKbn (calendar months, as the
+-- ledger screens pass their month boxes and ZaiGtMotochoLogic reads them: Tsuki of UF_ZaiFwGetTsukiInfo, whose month counts
+-- the rows carry; month 13
 -- the settlement vouchers, left out when @KessanShiwakeKbn is 1), in the columns of C_ZaiMotochoResult, per account
 -- (@syoriKbn 1), account and sub-account (2), or department and account (3; 4 also per month): for each group a balance
 -- row (Syubetsu 1: the opening balance of the year - M_ZaiKamokuZandaka.KishuZandaka for accounts, M_ZaiHojoZandaka for
@@ -3572,7 +3574,10 @@ GO
 -- account, the credit side for a credit account; dated the first day of its month and with an empty MotoMMDD, as
 -- ZaiGtMotochoLogic dates the carry-forward rows it makes itself), then one row per voucher side standing on it (Syubetsu 10: the own side
 -- Ji..., the other side Aite..., the amount and the side's tax in MotoKari/Kashi...Kingaku by the own side,
--- JiKariKashiFlg '0' debit, '1' credit), in date and entry order (MotochoSortKey). Accounts: all (@OutPutKamoku 0), the
+-- JiKariKashiFlg '0' debit, '1' credit), in date and entry order (MotochoSortKey), and after each month's rows its month
+-- total (Syubetsu 20: the month's debits and credits, dated the month's last day, Tekiyo " n 月 計" as ZaiGtMotochoLogic
+-- words the month totals it makes itself; ZaiGtMotochoLogic.PageControl gives a row its running balance when a row
+-- follows it). Accounts: all (@OutPutKamoku 0), the
 -- code range @JiKamokuCodeFrom-To with the sub-account codes at its ends (1), or the listed @JiShiteiKamoku/Hojo (2);
 -- departments within @JiBumonCodeFrom-To when given (per department, 3 and 4, only the sides that name a department of the
 -- client: 060 frmZaiBmMotochoOutput builds a page per department). Zandaka is left to the caller; the colour, total-transfer and
@@ -3620,10 +3625,16 @@ CREATE PROCEDURE UP_ZaiGtGetMotochoData
     @ColorSeikyuKbn nvarchar(2) = NULL,
     @DisableGokeiTenki bit = 0
 AS
-WITH Tsuki (Tsukisu, KikanFrom, KikanTo) AS (
+WITH Span (FromTsukisu, ToTsukisu) AS (
+    SELECT ISNULL(MIN(CASE WHEN T.Tsuki = @FromTsuki THEN T.Tsukisu END), 0), ISNULL(MIN(CASE WHEN T.Tsuki = @ToTsuki THEN T.Tsukisu END), 0)
+      FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS T
+     WHERE T.KiKbn = CAST(@KiKbn AS int)
+),
+Tsuki (Tsukisu, KikanFrom, KikanTo) AS (
     SELECT T.Tsukisu, T.KikanFrom, T.KikanTo
       FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS T
-     WHERE T.KiKbn = CAST(@KiKbn AS int) AND T.Tsukisu <= @ToTsuki
+     CROSS JOIN Span AS P
+     WHERE T.KiKbn = CAST(@KiKbn AS int) AND T.Tsukisu <= P.ToTsukisu
 ),
 Side (SerialNumber, Tsukisu, DenpyoDate, KessanKbn, NaibuTorihikiKbn, InputSortNumber, DenpyoNumber, Tekiyo, KakuninMarkNaibuID, InputStyleKbn,
       ModeKbn, TokureiName, Flg, JiKamokuNaibuID, JiHojoNaibuID, JiBumonNaibuID, JiInputKbn, JiZeiritsuKbn, JiKazeiKbn, JiSeikyuKbn, JiZeigaku,
@@ -3671,7 +3682,7 @@ Line AS (
        AND (@syoriKbn NOT IN (3, 4) OR B.BumonNaibuID IS NOT NULL)
 ),
 Result AS (
-    SELECT 1 AS Syubetsu, L.JiKamokuNaibuID, L.GHojo, L.GBumon, CASE WHEN @syoriKbn = 4 THEN L.GTsuki ELSE @FromTsuki END AS Tsukisuu,
+    SELECT 1 AS Syubetsu, L.JiKamokuNaibuID, L.GHojo, L.GBumon, CASE WHEN @syoriKbn = 4 THEN L.GTsuki ELSE P.FromTsukisu END AS Tsukisuu,
            MIN(L.JiKamokuCode) AS JiKamokuCode, MIN(L.JiKamokuCodeChar) AS JiKamokuCodeChar, MIN(L.JiHyojiName) AS JiHyojiName,
            MIN(L.JiHojoShiyoKbn) AS JiHojoShiyoKbn, MIN(L.JiBumonShiyoKbn) AS JiBumonShiyoKbn, MIN(L.JiProjectShiyoKbn) AS JiProjectShiyoKbn,
            MIN(CASE WHEN @syoriKbn = 2 THEN L.JiHojoCode END) AS JiHojoCode, MIN(CASE WHEN @syoriKbn = 2 THEN L.JiHojoHyojiName END) AS JiHojoHyojiName,
@@ -3680,42 +3691,55 @@ Result AS (
              * (CASE WHEN @syoriKbn = 1 THEN ISNULL((SELECT MAX(Z.KishuZandaka) FROM M_ZaiKamokuZandaka AS Z WHERE Z.JimushoID = @JimushoID AND Z.NaibuID = @NaibuID AND Z.KamokuNaibuID = L.JiKamokuNaibuID AND Z.KiKbn = CAST(@KiKbn AS nvarchar(2))), 0)
                      WHEN @syoriKbn = 2 THEN ISNULL((SELECT MAX(Z.KishuZandaka) FROM M_ZaiHojoZandaka AS Z WHERE Z.JimushoID = @JimushoID AND Z.NaibuID = @NaibuID AND Z.KamokuNaibuID = L.JiKamokuNaibuID AND Z.HojoNaibuID = L.GHojo AND Z.KiKbn = CAST(@KiKbn AS nvarchar(2))), 0)
                      ELSE 0 END
-                + SUM(CASE WHEN L.Tsukisu < CASE WHEN @syoriKbn = 4 THEN L.GTsuki ELSE @FromTsuki END THEN CASE WHEN L.Flg = '0' THEN L.Kingaku ELSE -L.Kingaku END * CASE WHEN L.JiTaishaku = '1' THEN -1 ELSE 1 END ELSE 0 END)) AS MotoKariKingaku,
+                + SUM(CASE WHEN L.Tsukisu < CASE WHEN @syoriKbn = 4 THEN L.GTsuki ELSE P.FromTsukisu END THEN CASE WHEN L.Flg = '0' THEN L.Kingaku ELSE -L.Kingaku END * CASE WHEN L.JiTaishaku = '1' THEN -1 ELSE 1 END ELSE 0 END)) AS MotoKariKingaku,
            CASE WHEN MIN(L.JiTaishaku) = '1' THEN 1 ELSE 0 END
              * (CASE WHEN @syoriKbn = 1 THEN ISNULL((SELECT MAX(Z.KishuZandaka) FROM M_ZaiKamokuZandaka AS Z WHERE Z.JimushoID = @JimushoID AND Z.NaibuID = @NaibuID AND Z.KamokuNaibuID = L.JiKamokuNaibuID AND Z.KiKbn = CAST(@KiKbn AS nvarchar(2))), 0)
                      WHEN @syoriKbn = 2 THEN ISNULL((SELECT MAX(Z.KishuZandaka) FROM M_ZaiHojoZandaka AS Z WHERE Z.JimushoID = @JimushoID AND Z.NaibuID = @NaibuID AND Z.KamokuNaibuID = L.JiKamokuNaibuID AND Z.HojoNaibuID = L.GHojo AND Z.KiKbn = CAST(@KiKbn AS nvarchar(2))), 0)
                      ELSE 0 END
-                + SUM(CASE WHEN L.Tsukisu < CASE WHEN @syoriKbn = 4 THEN L.GTsuki ELSE @FromTsuki END THEN CASE WHEN L.Flg = '0' THEN L.Kingaku ELSE -L.Kingaku END * CASE WHEN L.JiTaishaku = '1' THEN -1 ELSE 1 END ELSE 0 END)) AS MotoKashiKingaku,
+                + SUM(CASE WHEN L.Tsukisu < CASE WHEN @syoriKbn = 4 THEN L.GTsuki ELSE P.FromTsukisu END THEN CASE WHEN L.Flg = '0' THEN L.Kingaku ELSE -L.Kingaku END * CASE WHEN L.JiTaishaku = '1' THEN -1 ELSE 1 END ELSE 0 END)) AS MotoKashiKingaku,
            CAST(NULL AS int) AS SerialNumber, CAST(NULL AS datetime) AS DenpyoDate, 0 AS InputSortNumber, CAST(NULL AS nvarchar(2)) AS Flg
       FROM Line AS L
-     GROUP BY L.JiKamokuNaibuID, L.GHojo, L.GBumon, CASE WHEN @syoriKbn = 4 THEN L.GTsuki ELSE @FromTsuki END
+     CROSS JOIN Span AS P
+     GROUP BY L.JiKamokuNaibuID, L.GHojo, L.GBumon, CASE WHEN @syoriKbn = 4 THEN L.GTsuki ELSE P.FromTsukisu END
     UNION ALL
     SELECT 10, L.JiKamokuNaibuID, L.GHojo, L.GBumon, L.Tsukisu, L.JiKamokuCode, L.JiKamokuCodeChar, L.JiHyojiName, L.JiHojoShiyoKbn, L.JiBumonShiyoKbn,
            L.JiProjectShiyoKbn, L.JiHojoCode, L.JiHojoHyojiName, L.JiBumonCode, L.JiBumonName,
            CASE WHEN L.Flg = '0' THEN L.Kingaku ELSE 0 END, CASE WHEN L.Flg = '1' THEN L.Kingaku ELSE 0 END,
            L.SerialNumber, L.DenpyoDate, L.InputSortNumber, L.Flg
       FROM Line AS L
-     WHERE L.Tsukisu >= @FromTsuki
+     CROSS JOIN Span AS P
+     WHERE L.Tsukisu >= P.FromTsukisu
+    UNION ALL
+    SELECT 20, L.JiKamokuNaibuID, L.GHojo, L.GBumon, L.Tsukisu, MIN(L.JiKamokuCode), MIN(L.JiKamokuCodeChar), MIN(L.JiHyojiName), MIN(L.JiHojoShiyoKbn),
+           MIN(L.JiBumonShiyoKbn), MIN(L.JiProjectShiyoKbn), MIN(CASE WHEN @syoriKbn = 2 THEN L.JiHojoCode END), MIN(CASE WHEN @syoriKbn = 2 THEN L.JiHojoHyojiName END),
+           MIN(CASE WHEN @syoriKbn IN (3, 4) THEN L.JiBumonCode END), MIN(CASE WHEN @syoriKbn IN (3, 4) THEN L.JiBumonName END),
+           SUM(CASE WHEN L.Flg = '0' THEN L.Kingaku ELSE 0 END), SUM(CASE WHEN L.Flg = '1' THEN L.Kingaku ELSE 0 END),
+           CAST(NULL AS int), CAST(NULL AS datetime), 0, CAST(NULL AS nvarchar(2))
+      FROM Line AS L
+     CROSS JOIN Span AS P
+     WHERE L.Tsukisu >= P.FromTsukisu
+     GROUP BY L.JiKamokuNaibuID, L.GHojo, L.GBumon, L.Tsukisu
 )
-SELECT @JimushoID AS JimushoID, CAST(@NaibuID AS int) AS NaibuID, R.Syubetsu, R.Tsukisuu, R.SerialNumber, ISNULL(R.DenpyoDate, OT.KikanFrom) AS DenpyoDate,
+SELECT @JimushoID AS JimushoID, CAST(@NaibuID AS int) AS NaibuID, R.Syubetsu, R.Tsukisuu, R.SerialNumber, ISNULL(R.DenpyoDate, CASE WHEN R.Syubetsu = 20 THEN OT.KikanTo ELSE OT.KikanFrom END) AS DenpyoDate,
        YEAR(ISNULL(R.DenpyoDate, OT.KikanFrom)) AS MotoYY, CASE WHEN R.DenpyoDate IS NULL THEN '' ELSE RIGHT('0' + CAST(MONTH(R.DenpyoDate) AS nvarchar(2)), 2) + '/' + RIGHT('0' + CAST(DAY(R.DenpyoDate) AS nvarchar(2)), 2) END AS MotoMMDD,
        R.JiKamokuNaibuID, R.JiKamokuCode, R.JiKamokuCodeChar, R.JiHyojiName, R.JiHojoShiyoKbn, R.JiBumonShiyoKbn, R.JiProjectShiyoKbn,
        CASE WHEN R.Syubetsu = 1 THEN R.GHojo ELSE L.JiHojoNaibuID END AS JiHojoNaibuID, R.JiHojoCode, R.JiHojoHyojiName,
        CASE WHEN R.Syubetsu = 1 THEN R.GBumon ELSE L.JiBumonNaibuID END AS JiBumonNaibuID, R.JiBumonCode, R.JiBumonName,
        R.Flg AS JiKariKashiFlg, R.MotoKariKingaku, R.MotoKashiKingaku,
        CASE WHEN R.Flg = '0' THEN L.JiZeigaku ELSE 0 END AS MotoKariShohizeiKingaku, CASE WHEN R.Flg = '1' THEN L.JiZeigaku ELSE 0 END AS MotoKashiShohizeiKingaku,
-       L.KessanKbn, CASE WHEN R.Tsukisuu = 13 THEN '1' ELSE '0' END AS KessanTsukiKbn, L.NaibuTorihikiKbn, L.InputSortNumber, L.DenpyoNumber, L.Tekiyo,
+       L.KessanKbn, CASE WHEN R.Tsukisuu = 13 THEN '1' ELSE '0' END AS KessanTsukiKbn, L.NaibuTorihikiKbn, L.InputSortNumber, L.DenpyoNumber,
+       CASE WHEN R.Syubetsu = 20 THEN N'　　　　　　　 ' + RIGHT(' ' + CAST(MONTH(OT.KikanTo) AS nvarchar(2)), 2) + N' 月 計' ELSE L.Tekiyo END AS Tekiyo,
        L.KakuninMarkNaibuID, L.InputStyleKbn, L.ModeKbn, L.TokureiName, CAST(0 AS bit) AS IsZeinukiSeparation,
        L.JiInputKbn, L.JiZeiritsuKbn, L.JiKazeiKbn, L.JiSeikyuKbn,
        L.AiteKamokuNaibuID, AK.KamokuCode AS AiteKamokuCode, AK.KamokuCodeChar AS AiteKamokuCodeChar, AK.HyojiName AS AiteHyojiName,
        AK.HojoShiyoKbn AS AiteHojoShiyoKbn, AK.BumonShiyoKbn AS AiteBumonShiyoKbn, AK.ProjectShiyoKbn AS AiteProjectShiyoKbn,
        L.AiteHojoNaibuID, AH.HojoCode AS AiteHojoCode, AH.HyojiName AS AiteHojoHyojiName, L.AiteBumonNaibuID, AB.BumonCode AS AiteBumonCode,
        AB.BumonName AS AiteBumonName, L.AiteInputKbn, L.AiteZeiritsuKbn, L.AiteKazeiKbn, L.AiteSeikyuKbn,
-       0 AS Zandaka, CAST(0 AS bit) AS ColorFlg, CAST(0 AS bit) AS IsMenzei, CAST(0 AS bit) AS IsOutsideData, CAST(0 AS bit) AS IsFilterEdit, 0 AS OutsideKingaku,
+       CASE WHEN R.Syubetsu = 20 THEN CAST(NULL AS decimal(15,0)) ELSE 0 END AS Zandaka, CAST(0 AS bit) AS ColorFlg, CAST(0 AS bit) AS IsMenzei, CAST(0 AS bit) AS IsOutsideData, CAST(0 AS bit) AS IsFilterEdit, 0 AS OutsideKingaku,
        ROW_NUMBER() OVER (ORDER BY R.GBumon, R.JiKamokuCode, R.GHojo, R.Tsukisuu, R.Syubetsu, R.DenpyoDate, R.InputSortNumber, R.SerialNumber, R.Flg) AS MotochoSortKey
   FROM Result AS R
   LEFT JOIN Line AS L ON R.Syubetsu = 10 AND L.SerialNumber = R.SerialNumber AND L.Flg = R.Flg AND L.JiKamokuNaibuID = R.JiKamokuNaibuID
-  LEFT JOIN Tsuki AS OT ON R.Syubetsu = 1 AND OT.Tsukisu = R.Tsukisuu
+  LEFT JOIN Tsuki AS OT ON R.Syubetsu IN (1, 20) AND OT.Tsukisu = R.Tsukisuu
   LEFT JOIN M_ZaiKanjoKamoku AS AK ON AK.JimushoID = @JimushoID AND AK.NaibuID = @NaibuID AND AK.KamokuNaibuID = L.AiteKamokuNaibuID
   LEFT JOIN M_ZaiHojoKamoku AS AH ON AH.JimushoID = @JimushoID AND AH.NaibuID = @NaibuID AND AH.KamokuNaibuID = L.AiteKamokuNaibuID AND AH.HojoNaibuID = L.AiteHojoNaibuID
   LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS AB ON AB.JimushoID = @JimushoID AND AB.NaibuID = @NaibuID AND AB.BumonNaibuID = L.AiteBumonNaibuID

@@ -129,7 +129,7 @@ Namespace BusinessLogic
                 context.Komonsaki.ToJigyoNendo = #3/31/2027#
                 context.Komonsaki.ShimebiMonth = 3
                 context.Komonsaki.ShimebiDay = 31
-                Dim shiji As New ZaiGtMotochoData() With {.KiKbn = 1, .TsukiFrom = 1, .TsukiTo = 1, .OutPutKamoku = 1, .JiKamokuCodeFrom = Genkin, .JiKamokuCodeTo = Genkin}
+                Dim shiji As New ZaiGtMotochoData() With {.KiKbn = 1, .TsukiFrom = 4, .TsukiTo = 4, .OutPutKamoku = 1, .JiKamokuCodeFrom = Genkin, .JiKamokuCodeTo = Genkin}
 
                 Dim result = New ZaiGtMotochoLogic().GetMotochoList(context, 1, 1, 40, shiji)
 

@@ -14,7 +14,7 @@ Public Class J02GtOutputJobTests
     Private Const SerialNumber As Integer = 99021
 
     ''' <summary>Presses the job's button, types April to April, chooses PDF and presses F9; the printed report's text.</summary>
-    Friend Shared Function Print(menuID As String, reportClass As String, Optional more As Action(Of Form) = Nothing) As (Errors As List(Of String), Messages As List(Of String), Text As String)
+    Friend Shared Function Print(menuID As String, reportClass As String, Optional months As String = "uclFromMonth uclToMonth", Optional more As Action(Of Form) = Nothing) As (Errors As List(Of String), Messages As List(Of String), Text As String)
         Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
         Directory.CreateDirectory(dir)
         Dim before = Directory.GetFiles(dir)
@@ -27,8 +27,9 @@ Public Class J02GtOutputJobTests
                           "VALUES ('0001', 1, @p0, 0, '0', 901, @p1, 2, 0, 110000, 110000, 0, 0, '0', '0', 0, '2', 5, 0, 110000, 110000, 11000, 0, '1', '5', 10, '1', 110000, N'J02売上', 0, 1)",
                      SerialNumber, New Date(2026, 4, 10))
                 job.Run(menuID, Sub(screen)
-                                    DirectCast(screen.Controls.Find("uclFromMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
-                                    DirectCast(screen.Controls.Find("uclToMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                    For Each month As String In months.Split(" "c)
+                                        DirectCast(screen.Controls.Find(month, True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                    Next
                                     DirectCast(screen.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
                                     If more IsNot Nothing Then more(screen)
                                     BMenuJob.Press(screen, 9)
@@ -48,6 +49,23 @@ Public Class J02GtOutputJobTests
         Assert.NotNull(result.Text)
         Assert.Contains("J02売上", result.Text)
         Assert.Contains("110,000", result.Text)
+    End Sub
+
+    <Fact>
+    Public Sub CashBookPrintsTheVoucher()
+        Dim result = Print("mnuGtSuitochoOutput", "ZaiGtSuitochoOutputEdit", "uclFromOutputMonth uclToOutputMonth")
+        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors))
+        Assert.NotNull(result.Text)
+        Assert.Contains("J02売上", result.Text)
+        Assert.Contains("110,000", result.Text)
+    End Sub
+
+    <Fact>
+    Public Sub LedgerPrintsTheCreditAccountsBalance()
+        Dim result = Print("mnuGtMotochoOutput", "ZaiGtMotochoOutputEdit", "uclFromOutputMonth uclToOutputMonth")
+        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors))
+        Assert.NotNull(result.Text)
+        Assert.Contains("J02売上", result.Text)
     End Sub
 
     Friend Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)
