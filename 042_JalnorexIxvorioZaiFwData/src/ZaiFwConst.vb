@@ -782,10 +782,13 @@ Public Class ZaiFwConst
         ' Names the reports pass for these four colour categories: no category (Kara gets
         ' no colours at all), trial balances, analysis sheets, management sheets (budget,
         ' departments, projects, cash flow, sub-ledgers, special) and slips.
-        None = -1
         Non = -1
         Kara = -1
         Gt = 0
+        ' The report-style trial balance (063 ZaiGtHokokushikiShisanhyoOutputEdit) names it, and its detail
+        ' subreports (SubL/SubR, default category) take their colours from it, so it is the trial balances'
+        ' category of its siblings (Kanjoshiki, Y), not "no category".
+        None = 0
         Kanjoshiki = 0
         Chohyo = 0
         Form0301 = 0

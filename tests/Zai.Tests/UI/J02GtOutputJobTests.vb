@@ -68,6 +68,14 @@ Public Class J02GtOutputJobTests
         Assert.Contains("J02売上", result.Text)
     End Sub
 
+    <Fact>
+    Public Sub TrialBalancePrintsAprilsAmounts()
+        Dim result = Print("mnuGtShisanhyoOutput", "ZaiGtHokokushikiShisanhyoOutputEditControl", "uclFromOutputMonthID uclToOutputMonthID")
+        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
+        Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
+        Assert.Contains("110,000", result.Text)
+    End Sub
+
     Friend Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)
         Using cmd As New SqlCommand(sql, con)
             For i As Integer = 0 To values.Length - 1
