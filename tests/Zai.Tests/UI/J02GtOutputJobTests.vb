@@ -76,6 +76,16 @@ Public Class J02GtOutputJobTests
         Assert.Contains("110,000", result.Text)
     End Sub
 
+    <Fact>
+    Public Sub WorksheetPrintsAprilsAmounts()
+        Dim title As String = Nothing
+        Dim result = Print("mnuGtSeisanhyoOutput", "ZaiGtHokokushikiShisanhyoOutputEditControl", "uclFromOutputMonthID uclToOutputMonthID", Sub(screen) title = screen.Text)
+        Assert.Equal("精算表出力", title)
+        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
+        Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
+        Assert.Contains("110,000", result.Text)
+    End Sub
+
     Friend Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)
         Using cmd As New SqlCommand(sql, con)
             For i As Integer = 0 To values.Length - 1

@@ -1,0 +1,151 @@
+Imports System.Data.SqlClient
+Imports Jalnorex.Ixvorio.Framework.Data
+Imports Jalnorex.Ixvorio.Framework.DataAccess
+Imports Jalnorex.Ixvorio.Framework.UI
+Imports Jalnorex.Ixvorio.Zai.Fw.DataAccess
+Imports Jalnorex.Ixvorio.Zai.Sw.Data
+Imports Jalnorex.Ixvorio.Zai.Sw.DataAccess
+
+''' <summary>
+''' The journal jobs of page 02 (仕訳入力・月次処理), each pressed on its own menu button: the daily totals (37) recounted for
+''' a typed day, the distributed-input reflection (39) posting the chosen user's pending vouchers, and the machine setting
+''' (41), whose screen no part holds.
+''' </summary>
+<Collection("Database")>
+Public Class J02SwJobTests
+
+    ''' <summary>Types the text into the field as a user does (the box counts as edited); leaving it validates it.</summary>
+    Friend Shared Sub TypeInto(c As Control, text As String)
+        c.Focus()
+        Application.DoEvents()
+        c.Text = text
+        Dim modified = c.GetType().GetProperty("Modified")
+        If modified IsNot Nothing AndAlso modified.CanWrite Then modified.SetValue(c, True)
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' 02-37: with 27 May typed and 再集計 pressed, the grid lists the accounts with the day's voucher (普通預金 6,543 to
+    ''' 現金, the test's own) in the debit column of 131 and the credit column of 111.
+    ''' </summary>
+    <Fact>
+    Public Sub DailyTotalsRecountTheTypedDay()
+        Dim debit As String = Nothing, credit As String = Nothing, header As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                J02GtOutputJobTests.Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, Kingaku, Tekiyo) " &
+                                              "VALUES ('0001', 1, 99022, 0, '0', @p0, 2, 0, 6543, 6543, 1, 0, 6543, 6543, 6543, N'nikkei')", New Date(2026, 5, 27))
+                job.Run("mnuSwNikkeiHyo", Sub(screen)
+                                              TypeInto(screen.Controls.Find("txtTsuki", True).Single(), "5")
+                                              TypeInto(screen.Controls.Find("txtDay", True).Single(), "27")
+                                              DirectCast(screen.Controls.Find("btnReCalc", True).Single(), Button).PerformClick()
+                                              Application.DoEvents()
+                                              Dim sheet = DirectCast(screen.Controls.Find("dgdNikkeiHyo", True).Single(), JalnorexMultiRowSheetEx)
+                                              header = sheet.Template.ColumnHeaders(3, 0).Text
+                                              For r As Integer = 0 To sheet.MaxMRows - 1
+                                                  If sheet(r, 0, 0).Text = "131" Then debit = sheet(r, 3, 0).Text
+                                                  If sheet(r, 0, 0).Text = "111" Then credit = sheet(r, 4, 0).Text
+                                              Next
+                                          End Sub)
+            Finally
+                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99022")
+            End Try
+        End Using
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("借方", header)
+        Assert.Equal("6,543", debit)
+        Assert.Equal("6,543", credit)
+    End Sub
+
+    ''' <summary>
+    ''' 02-39: the list shows each user with vouchers entered apart (two users of the test's own, February 2027); with the
+    ''' first user's row chosen, F10 (and Yes) posts only that user's voucher to the journal.
+    ''' </summary>
+    <Fact>
+    Public Sub ReflectionPostsTheChosenUsersVouchers()
+        ' Two users of the office signed in on other machines (the menu drops entries of users not signed in).
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            For Each user As String In {"j02user1", "j02user2"}
+                J02GtOutputJobTests.Exec(con, "INSERT INTO M_FwkUser (UserID, UserName, UserNameRyakusyo, ZaiUserSetteiMenuKbn, JimushoID, LastUpdateUserID, LastUpdateTime) VALUES (@p0, @p0, @p0, '0', '0001', 'zai01', '2026-04-01')", user)
+                J02GtOutputJobTests.Exec(con, "INSERT INTO T_FwkLoginUser (JimushoID, UserID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', @p0, @p0, '2026-04-01')", user)
+            Next
+        End Using
+        Enter("j02user1", 1111)
+        Enter("j02user2", 2222)
+        Dim listed As New List(Of String)()
+        Dim job As New BMenuJob(Function(f) False)
+        Dim posted As Integer, pending As Integer
+        Try
+            job.Run("mnuSwBunsanHanneiShori", Sub(screen)
+                                                  Dim sheet = DirectCast(screen.Controls.Find("dgdShiwakeDenpyoTemp", True).Single(), JalnorexMultiRowSheetEx)
+                                                  For r As Integer = 0 To sheet.MaxMRows - 1
+                                                      listed.Add(sheet(r, 0, 0).Text & " " & sheet(r, 1, 0).Text)
+                                                  Next
+                                                  Dim mine As Integer = listed.FindIndex(Function(l) l.StartsWith("j02user1"))
+                                                  If mine >= 0 Then sheet.ActivePosition = New GrapeCity.Win.ElTabelle.MPosition(mine, 0, 0)
+                                                  Application.DoEvents()
+                                                  BMenuJob.Press(screen, 10)
+                                              End Sub)
+            Using con As SqlConnection = Connection.Create("Pap05DB")
+                con.Open()
+                posted = CInt(New SqlCommand("SELECT COUNT(*) FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND Kingaku = 1111 AND DenpyoDate >= '2027-02-01'", con).ExecuteScalar())
+            End Using
+            pending = New ZaiBunsanControlDac().AbnormalEndRestore(Context("zai01"), "j02user2", 0).Tables(0).Rows.Count
+        Finally
+            Using con As SqlConnection = Connection.Create("Pap05DB")
+                con.Open()
+                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND Kingaku IN (1111, 2222) AND DenpyoDate >= '2027-02-01'")
+                J02GtOutputJobTests.Exec(con, "DELETE FROM T_ZaiShiwakeDenpyoTemp WHERE JimushoID = '0001' AND NaibuID = 1 AND Kingaku IN (1111, 2222)")
+                J02GtOutputJobTests.Exec(con, "DELETE FROM T_FwkLoginUser WHERE JimushoID = '0001' AND UserID IN ('j02user1', 'j02user2')")
+                J02GtOutputJobTests.Exec(con, "DELETE FROM M_FwkUser WHERE JimushoID = '0001' AND UserID IN ('j02user1', 'j02user2')")
+            End Using
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Contains(listed, Function(l) l.StartsWith("j02user1") AndAlso l.EndsWith(" 1"))
+        Assert.Contains(listed, Function(l) l.StartsWith("j02user2"))
+        Assert.Equal(1, posted)
+        Assert.Equal(1, pending)
+    End Sub
+
+    ''' <summary>02-41: the machine setting's screen stands in no part; the press gives the program's own answer, no error.</summary>
+    <Fact>
+    Public Sub MachineSettingSaysItsScreenIsAbsent()
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuCmmMachineSetting", Sub(screen)
+                                        End Sub)
+        Assert.DoesNotContain(job.Errors, Function(e) e.Contains("Exception"))
+        Assert.Contains(job.Messages, Function(m) m.Contains("画面 frmCmmMachineSetting を開けません。"))
+    End Sub
+
+    Private Shared Function Context(ByVal userID As String) As UserContextData
+        Dim user As New UserContextData() With {.JimushoID = "0001", .SubSystemID = "Zai"}
+        user.User.UserID = userID
+        user.Komonsaki.NaibuID = 1
+        user.Komonsaki.FromJigyoNendo = New Date(2026, 4, 1)
+        user.Komonsaki.ToJigyoNendo = New Date(2027, 3, 31)
+        Return user
+    End Function
+
+    ''' <summary>A voucher the user entered apart (distributed input), through the program's entry DAC.</summary>
+    Private Shared Sub Enter(ByVal userID As String, ByVal kingaku As Decimal)
+        Dim entry As New ZaiSwTempResultData()
+        Dim row = entry.ZaiShiwakeDenpyoTemp.T_ZaiShiwakeDenpyoTemp.NewT_ZaiShiwakeDenpyoTempRow()
+        row.JimushoID = "0001"
+        row.NaibuID = 1
+        row.DenpyoKanriNumber = -1
+        row.DeleteKbn = False
+        row.KessanKbn = "0"
+        row.DenpyoDate = New Date(2027, 2, 15)
+        row.KariKamokuNaibuID = 6
+        row.KashiKamokuNaibuID = 1
+        row.Kingaku = kingaku
+        row.SakuseiKbn = "1"
+        row.KakuteiKbn = "1"
+        entry.ZaiShiwakeDenpyoTemp.T_ZaiShiwakeDenpyoTemp.AddT_ZaiShiwakeDenpyoTempRow(row)
+        Call New ZaiSwTempResultDac().WriteData(Context(userID), entry)
+    End Sub
+
+End Class
