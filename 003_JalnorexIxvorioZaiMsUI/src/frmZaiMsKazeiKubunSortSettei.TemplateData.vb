@@ -7,6 +7,8 @@ Partial Public Class frmZaiMsKazeiKubunSortSettei
     ''' <summary>課税区分一覧のテンプレートを1行2列で始めます</summary>
     Protected Overrides Sub OnLoad(ByVal e As EventArgs)
         Me.dgdKazeiKbn.Template.Cells.MaxColumns = 2
+        Me.dgdKazeiKbn.ColumnHeaders(0).Caption = "コード"
+        Me.dgdKazeiKbn.ColumnHeaders(1).Caption = "課税区分名"
         MyBase.OnLoad(e)
     End Sub
 

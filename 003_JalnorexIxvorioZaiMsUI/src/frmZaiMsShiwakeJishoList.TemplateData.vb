@@ -15,7 +15,11 @@ Partial Public Class frmZaiMsShiwakeJishoList
         Me.dgdShiwakeJisho.Template.Cells(SheetColumn.Code, 0).DataField = "JishoCode"
         Me.dgdShiwakeJisho.Template.Cells(SheetColumn.Tekiyo, 0).DataField = "TorihikiTekiyoName"
         Me.dgdShiwakeJisho.Template.Cells(SheetColumn.Furigana, 0).DataField = "TorihikiTekiyoNameFurigana"
-        Me.dgdShiwakeJisho.Template.Cells(SheetColumn.Settei, 0).Editor = New ButtonEditor()
+        Me.dgdShiwakeJisho.Template.Cells(SheetColumn.Settei, 0).Editor = New ButtonEditor() With {.Caption = "設定"}
+        Dim captions() As String = {"コード", "摘要", "フリガナ", "設定"}
+        For i As Integer = 0 To captions.Length - 1
+            Me.dgdShiwakeJisho.ColumnHeaders(i).Caption = captions(i)
+        Next
         MyBase.OnLoad(e)
     End Sub
 

@@ -22,7 +22,7 @@ Namespace GrapeCity.Win.ElTabelle
 
         Protected Sub New()
             MyBase.New()
-            View = New DataGridView()
+            View = New GridView()
             View.VirtualMode = True
             View.Dock = DockStyle.Fill
             View.AllowUserToAddRows = False
@@ -38,6 +38,28 @@ Namespace GrapeCity.Win.ElTabelle
             Columns = New LineCollection(Of Column)(Me, Function() GridColumnCount())
             Rows = New LineCollection(Of Row)(Me, Function() GridRowCount())
         End Sub
+
+        ''' <summary>The view: a DataGridView that tells while it binds anew (it then picks its first cell itself).</summary>
+        Private Class GridView
+            Inherits DataGridView
+            Friend Rebinding As Boolean
+            Protected Overrides Sub OnHandleCreated(e As EventArgs)
+                Rebinding = True
+                Try
+                    MyBase.OnHandleCreated(e)
+                Finally
+                    Rebinding = False
+                End Try
+            End Sub
+            Protected Overrides Sub OnBindingContextChanged(e As EventArgs)
+                Rebinding = True
+                Try
+                    MyBase.OnBindingContextChanged(e)
+                Finally
+                    Rebinding = False
+                End Try
+            End Sub
+        End Class
 
         ''' <summary>Number of rows of the view</summary>
         Protected MustOverride Function GridRowCount() As Integer
@@ -301,6 +323,12 @@ Namespace GrapeCity.Win.ElTabelle
 
         Private Sub View_CellValueNeeded(sender As Object, e As DataGridViewCellValueEventArgs) Handles View.CellValueNeeded
             Dim c As Cell = FindCell(e.RowIndex, e.ColumnIndex)
+            Dim button As Editors.ButtonEditor = TryCast(If(c IsNot Nothing, c.Editor, DefaultEditor(e.RowIndex, e.ColumnIndex)), Editors.ButtonEditor)
+            If button IsNot Nothing Then
+                ' a button cell shows its caption (or the text its caller gave it)
+                e.Value = If(c IsNot Nothing AndAlso c.Text <> "", c.Text, If(button.Caption, ""))
+                Return
+            End If
             If c Is Nothing Then Return
             If TypeOf c.Editor Is Editors.CheckBoxEditor Then
                 e.Value = If(c.Value Is Nothing OrElse IsDBNull(c.Value), "", If(CBool(c.Value), "■", "□"))
@@ -372,6 +400,9 @@ Namespace GrapeCity.Win.ElTabelle
                     c.Value = Not (c.Value IsNot Nothing AndAlso Not IsDBNull(c.Value) AndAlso CBool(c.Value))
                     OnCellEdited(e.RowIndex, e.ColumnIndex)
                 End If
+                If TypeOf If(c IsNot Nothing, c.Editor, DefaultEditor(e.RowIndex, e.ColumnIndex)) Is Editors.ButtonEditor AndAlso (c Is Nothing OrElse c.Enabled) Then
+                    OnButtonClicked(e.RowIndex, e.ColumnIndex)
+                End If
                 OnGridCellClick(e.RowIndex, e.ColumnIndex, False)
             End If
             OnClick(EventArgs.Empty)
@@ -383,8 +414,9 @@ Namespace GrapeCity.Win.ElTabelle
         End Sub
 
         Private Sub View_CurrentCellChanged(sender As Object, e As EventArgs) Handles View.CurrentCellChanged
-            ' the view sets its first cell itself while the grid is laid out (rows/template): not a move into a cell
-            If m_Moving OrElse m_Laying Then Return
+            ' the view sets its first cell itself while the grid is laid out (rows/template) and when it binds anew (its
+            ' handle created, its parent's binding context set: before the form's Load has run): not a move into a cell
+            If m_Moving OrElse m_Laying OrElse DirectCast(View, GridView).Rebinding Then Return
             Dim cur As DataGridViewCell = View.CurrentCell
             If cur Is Nothing Then Return
             If cur.RowIndex = m_LastRow AndAlso cur.ColumnIndex = m_LastColumn Then Return
@@ -444,6 +476,9 @@ Namespace GrapeCity.Win.ElTabelle
         End Sub
 
         Protected Overridable Sub OnGridCellClick(ByVal row As Integer, ByVal column As Integer, ByVal doubleClick As Boolean)
+        End Sub
+        ''' <summary>The button of a button cell was pressed</summary>
+        Protected Overridable Sub OnButtonClicked(ByVal row As Integer, ByVal column As Integer)
         End Sub
         ''' <summary>The user dragged a column to a new width</summary>
         Protected Overridable Sub OnUserColumnResized(ByVal column As Integer, ByVal width As Integer)
@@ -1000,6 +1035,10 @@ Namespace GrapeCity.Win.ElTabelle
         Protected Overrides Sub OnGridCellClick(row As Integer, column As Integer, doubleClick As Boolean)
             Dim e As New ClickEventArgs(New Position(column, row))
             If doubleClick Then RaiseEvent CellDoubleClick(Me, e) Else RaiseEvent CellClick(Me, e)
+        End Sub
+
+        Protected Overrides Sub OnButtonClicked(row As Integer, column As Integer)
+            RaiseEvent CellNotify(Me, New CellNotifyEventArgs(New Position(column, row), CellNotifyEvents.ButtonClicked))
         End Sub
 
         Protected Overrides Function OnGridLeaveCell(row As Integer, column As Integer, newRow As Integer, newColumn As Integer) As Boolean
@@ -1805,6 +1844,10 @@ Namespace GrapeCity.Win.ElTabelle
         Protected Overrides Sub OnGridCellClick(row As Integer, column As Integer, doubleClick As Boolean)
             Dim e As New MClickEventArgs(ToMPosition(row, column))
             If doubleClick Then RaiseEvent CellDoubleClick(Me, e) Else RaiseEvent CellClick(Me, e)
+        End Sub
+
+        Protected Overrides Sub OnButtonClicked(row As Integer, column As Integer)
+            RaiseEvent CellNotify(Me, New MCellNotifyEventArgs(ToMPosition(row, column), CellNotifyEvents.ButtonClicked))
         End Sub
 
         Protected Overrides Function OnGridLeaveCell(row As Integer, column As Integer, newRow As Integer, newColumn As Integer) As Boolean
