@@ -1829,11 +1829,17 @@ Namespace GrapeCity.Win.ElTabelle
             If view Is Nothing Then Return
             ClearCells()
             m_MaxMRows = view.Count
+            ' a template that binds its cells by DataField shows those alone; one that binds none takes a cell per column
+            Dim bound As Boolean = False
+            For Each c As System.Data.DataColumn In view.Table.Columns
+                If m_Template.Cells.GetDataFieldIndex(c.ColumnName).X >= 0 Then bound = True
+            Next
             For i As Integer = 0 To view.Count - 1
                 For Each col As System.Data.DataColumn In view.Table.Columns
                     Dim v As Object = view(i)(col.ColumnName)
                     ' the cell whose DataField names the column, else the cell of that name
                     Dim p As Point = m_Template.Cells.GetDataFieldIndex(col.ColumnName)
+                    If p.X < 0 AndAlso bound AndAlso Not m_Template.Cells.HasKey(col.ColumnName) Then Continue For
                     Dim cell As MCell = If(p.X >= 0, Item(i, p.X, p.Y), Item(i, col.ColumnName))
                     cell.Value = If(IsDBNull(v), Nothing, v)
                 Next
