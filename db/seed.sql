@@ -469,3 +469,15 @@ INSERT INTO M_ZaiKazeiKbnSettei (JimushoID, SearchKariYoso1, SearchKariShikibets
 -- db/routines.sql UP_ZaiShGetShohizeiErrCheck, each named by what the routine checks (no name stands in the code)
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 63, N'1', N'課税区分未登録', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 63, N'2', N'税率適用期間外', N'zai01', N'2026-04-01');
+-- the client's ten confirmation marks, unnamed: a new client has them (the mark screen, 003 frmZaiMsKakuninMarkInput
+-- GetData, names the rows it loaded; the journal screens' mark list skips the unnamed ones)
+INSERT INTO M_ZaiKakuninMark (JimushoID, NaibuID, KakuninMarkName, KakuninMarkNaibuID, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'', 1, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKakuninMark (JimushoID, NaibuID, KakuninMarkName, KakuninMarkNaibuID, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'', 2, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKakuninMark (JimushoID, NaibuID, KakuninMarkName, KakuninMarkNaibuID, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'', 3, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKakuninMark (JimushoID, NaibuID, KakuninMarkName, KakuninMarkNaibuID, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'', 4, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKakuninMark (JimushoID, NaibuID, KakuninMarkName, KakuninMarkNaibuID, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'', 5, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKakuninMark (JimushoID, NaibuID, KakuninMarkName, KakuninMarkNaibuID, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'', 6, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKakuninMark (JimushoID, NaibuID, KakuninMarkName, KakuninMarkNaibuID, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'', 7, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKakuninMark (JimushoID, NaibuID, KakuninMarkName, KakuninMarkNaibuID, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'', 8, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKakuninMark (JimushoID, NaibuID, KakuninMarkName, KakuninMarkNaibuID, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'', 9, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKakuninMark (JimushoID, NaibuID, KakuninMarkName, KakuninMarkNaibuID, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'', 10, N'zai01', N'2026-04-01');
