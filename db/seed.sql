@@ -481,3 +481,34 @@ INSERT INTO M_ZaiKakuninMark (JimushoID, NaibuID, KakuninMarkName, KakuninMarkNa
 INSERT INTO M_ZaiKakuninMark (JimushoID, NaibuID, KakuninMarkName, KakuninMarkNaibuID, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'', 8, N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKakuninMark (JimushoID, NaibuID, KakuninMarkName, KakuninMarkNaibuID, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'', 9, N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKakuninMark (JimushoID, NaibuID, KakuninMarkName, KakuninMarkNaibuID, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'', 10, N'zai01', N'2026-04-01');
+-- the journal error search pattern's choices (017 frmZaiKcShiwakeErrorSearchPatternSettei.InitKbnNameInfoComboItems
+-- fills its combos from KbnNameID 12-15, the match kinds, and 16-20, the debit/credit kinds; the words and codes are
+-- the items its Designer gives the same combos)
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'12', N'0', N'一致', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'12', N'1', N'以外', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'13', N'0', N'一致', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'13', N'1', N'以外', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'14', N'0', N'一致', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'14', N'1', N'以外', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'15', N'0', N'一致', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'15', N'1', N'以外', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'16', N'0', N'借貸いずれか', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'16', N'1', N'借方のみ', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'16', N'2', N'貸方のみ', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'16', N'3', N'借貸両方', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'17', N'0', N'借貸いずれか', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'17', N'1', N'借方のみ', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'17', N'2', N'貸方のみ', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'17', N'3', N'借貸両方', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'18', N'0', N'借貸いずれか', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'18', N'1', N'借方のみ', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'18', N'2', N'貸方のみ', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'18', N'3', N'借貸両方', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'19', N'0', N'借貸いずれか', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'19', N'1', N'借方のみ', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'19', N'2', N'貸方のみ', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'19', N'3', N'借貸両方', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'20', N'0', N'借貸いずれか', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'20', N'1', N'借方のみ', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'20', N'2', N'貸方のみ', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'20', N'3', N'借貸両方', N'zai01', N'2026-04-01');

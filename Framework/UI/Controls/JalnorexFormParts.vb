@@ -386,6 +386,14 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Me.Controls.Add(bar)
         End Sub
 
+        ''' <summary>
+        ''' 閉じる: 隠すだけです。呼び出し側は一つのダイアログを表示と閉じるとに使い回し、最後に Dispose します
+        ''' (frmZaiFwFormBase の myProgress、frmZaiKcShohizeiErrorCheckKikanSettei の Progress)。
+        ''' </summary>
+        Public Shadows Sub Close()
+            If Not Me.IsDisposed Then Me.Hide()
+        End Sub
+
         Public Property Title As String
             Get
                 Return Me.Text

@@ -397,8 +397,9 @@ Namespace GrapeCity.Win.ElTabelle
             If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then
                 Dim c As Cell = FindCell(e.RowIndex, e.ColumnIndex)
                 If c IsNot Nothing AndAlso TypeOf c.Editor Is Editors.CheckBoxEditor AndAlso IsEditable(e.RowIndex, e.ColumnIndex) Then
-                    c.Value = Not (c.Value IsNot Nothing AndAlso Not IsDBNull(c.Value) AndAlso CBool(c.Value))
+                    c.Value = Not (c.Value IsNot Nothing AndAlso Not IsDBNull(c.Value) AndAlso CStr(c.Value) <> "" AndAlso CBool(c.Value))
                     OnCellEdited(e.RowIndex, e.ColumnIndex)
+                    OnCheckChanged(e.RowIndex, e.ColumnIndex)
                 End If
                 If TypeOf If(c IsNot Nothing, c.Editor, DefaultEditor(e.RowIndex, e.ColumnIndex)) Is Editors.ButtonEditor AndAlso (c Is Nothing OrElse c.Enabled) Then
                     OnButtonClicked(e.RowIndex, e.ColumnIndex)
@@ -479,6 +480,9 @@ Namespace GrapeCity.Win.ElTabelle
         End Sub
         ''' <summary>The button of a button cell was pressed</summary>
         Protected Overridable Sub OnButtonClicked(ByVal row As Integer, ByVal column As Integer)
+        End Sub
+        ''' <summary>The user switched a check box cell</summary>
+        Protected Overridable Sub OnCheckChanged(ByVal row As Integer, ByVal column As Integer)
         End Sub
         ''' <summary>The user dragged a column to a new width</summary>
         Protected Overridable Sub OnUserColumnResized(ByVal column As Integer, ByVal width As Integer)
@@ -1039,6 +1043,10 @@ Namespace GrapeCity.Win.ElTabelle
 
         Protected Overrides Sub OnButtonClicked(row As Integer, column As Integer)
             RaiseEvent CellNotify(Me, New CellNotifyEventArgs(New Position(column, row), CellNotifyEvents.ButtonClicked))
+        End Sub
+
+        Protected Overrides Sub OnCheckChanged(row As Integer, column As Integer)
+            RaiseEvent CellNotify(Me, New CellNotifyEventArgs(New Position(column, row), CellNotifyEvents.CheckedChanged))
         End Sub
 
         Protected Overrides Function OnGridLeaveCell(row As Integer, column As Integer, newRow As Integer, newColumn As Integer) As Boolean
@@ -1854,6 +1862,10 @@ Namespace GrapeCity.Win.ElTabelle
 
         Protected Overrides Sub OnButtonClicked(row As Integer, column As Integer)
             RaiseEvent CellNotify(Me, New MCellNotifyEventArgs(ToMPosition(row, column), CellNotifyEvents.ButtonClicked))
+        End Sub
+
+        Protected Overrides Sub OnCheckChanged(row As Integer, column As Integer)
+            RaiseEvent CellNotify(Me, New MCellNotifyEventArgs(ToMPosition(row, column), CellNotifyEvents.CheckedChanged))
         End Sub
 
         Protected Overrides Function OnGridLeaveCell(row As Integer, column As Integer, newRow As Integer, newColumn As Integer) As Boolean
