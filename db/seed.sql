@@ -512,3 +512,31 @@ INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemNa
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'20', N'1', N'借方のみ', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'20', N'2', N'貸方のみ', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'20', N'3', N'借貸両方', N'zai01', N'2026-04-01');
+-- the element ranges the consumption-tax account summary reads (028 ZaiShKamokuShukeihyoOutputCreateLogic.GetYosoShikibetsuIDList;
+-- CreateYosoShikibetsuData takes the first row of each): element codes under the roots the seed already names (assets '1',
+-- liabilities '2', revenue '4', expenses '5', manufacturing '6'); the seeded accounts carry YosoKbn '0', so none falls in a range
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeUriage', N'41', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeKengyoUriagedaka', N'42', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeSonnekiChosei', N'43', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeEigyogaiRieki', N'44', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeTokubetsuRieki', N'45', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeRyudoShisan', N'11', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeYukeiKoteiShisan', N'12', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeMukeiKoteiShisan', N'13', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeToshiSonotaShisan', N'14', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'KoteiShisan', N'15', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeKurinobeShisan', N'16', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeJigyonushiKashi', N'17', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeJigyonushiKari', N'27', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeKyuyohi', N'51', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeZairyohi', N'61', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeRomuhi', N'62', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeGaichuhi', N'63', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeKeihi', N'64', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeTokiSeizoHiyo', N'65', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeSeizoGenkaMatsubi', N'66', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeUriagegenka', N'52', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeKengyoUriageGenka', N'53', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeHankanhi', N'54', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeEigyogaiHiyo', N'55', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeTokubetsuSonshitsu', N'56', N'0', N'zai01', N'2026-04-01');
