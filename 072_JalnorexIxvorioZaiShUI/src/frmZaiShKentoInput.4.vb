@@ -136,11 +136,22 @@ Partial Public Class frmZaiShKentoInput
                 ' visibility, and it leaves Kisu3 unchanged.
                 Dim shzKomonsakiInfoRow As CmmKomonsakiInfoData.M_CmmKomonsakiInfoRow = shzKomonsakiData.ShzKomonsakiInfoData.M_CmmKomonsakiInfo(0)
 
-                ' Here the business year range supplies the start and end dates, and nothing is
-                ' set for tax class, business flags or amounts.
+                ' Here the business year range supplies the start and end dates and the client's
+                ' taxation method (the codes F9's data copy takes from the same column), and nothing
+                ' is set for business flags or amounts.
                 With shzKomonsakiInfoRow
                     '期数
                     txtKi3.Value = .Kisu
+                    '課税区分
+                    If Not .IsKazeiKbnNull Then
+                        If .KazeiKbn = HonzokuKazei Then
+                            optHonsoku3.Checked = True
+                        ElseIf .KazeiKbn = KaniKazei Then
+                            optKani3.Checked = True
+                        Else
+                            optMenzei3.Checked = True
+                        End If
+                    End If
 
                     If Not .IsFromJigyoNendoNull Then
                         '事業開始日
