@@ -5,9 +5,8 @@ Imports Jalnorex.Ixvorio.Zai.Fw.DataAccess
 Imports Jalnorex.Ixvorio.Zai.Fw.UI
 
 ''' <summary>
-''' The confirmation-mark master (003 frmZaiMsKakuninMarkInput, menu mnuMsKakuninMarkInput): the
-''' client's marks fill the ten name boxes, closing the screen saves the edited names, and two boxes
-''' with the same name (spaces ignored) keep the screen open and save nothing.
+''' The confirmation-mark master (003 frmZaiMsKakuninMarkInput, menu mnuMsKakuninMarkInput): two boxes
+''' with the same name (spaces ignored) keep the screen open and save nothing (the save itself: PMsPage01JobTests).
 ''' </summary>
 <Collection("Database")>
 Public Class M3MsKakuninMarkInputTests
@@ -68,20 +67,6 @@ Public Class M3MsKakuninMarkInputTests
         Assert.True(failure Is Nothing, failure)
         Return result
     End Function
-
-    <Fact>
-    Public Sub ClosingSavesTheEditedMarkNames()
-        Dim context = Program.CreateMenu().UserContext
-        SeedMarks(context.JimushoID, context.Komonsaki.NaibuID)
-
-        Dim r = EditAndClose(Sub(frm) frm.Controls.Find("txtKakuninMarkName3", True)(0).Text = "要確認",
-                             Function() SavedName(context.JimushoID, context.Komonsaki.NaibuID, 3))
-
-        Assert.Equal("済,保留,", r.Loaded)
-        Assert.False(r.StayedOpen)
-        Assert.Equal("済", SavedName(context.JimushoID, context.Komonsaki.NaibuID, 1))
-        Assert.Equal("要確認", r.Probed)
-    End Sub
 
     <Fact>
     Public Sub ARepeatedNameKeepsTheScreenOpenAndSavesNothing()

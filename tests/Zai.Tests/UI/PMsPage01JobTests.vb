@@ -1,0 +1,138 @@
+Imports System.Data.SqlClient
+Imports System.Reflection
+Imports GrapeCity.Win.ElTabelle
+Imports Jalnorex.Ixvorio.Framework.DataAccess
+Imports Jalnorex.Ixvorio.Framework.UI
+
+''' <summary>
+''' Jobs of menu page 01 (事前登録処理) as their user runs them on the seeded client: each job's own button, the values
+''' typed into the screen's controls, the screen's own buttons or keys; what the screen shows and what is stored.
+''' </summary>
+<Collection("Database")>
+Public Class PMsPage01JobTests
+
+    ''' <summary>01-32: the account list shows its columns; the code typed into the head-search box moves to its row.</summary>
+    <Fact>
+    Public Sub AccountCodeTypedFindsItsRow()
+        Dim headers As String = Nothing, found As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuMsKanjoKamokuInput", Sub(screen)
+                                             Dim sheet = DirectCast(screen.Controls.Find("shtKanjoKamoku", True).Single(), Sheet)
+                                             headers = String.Join(",", Enumerable.Range(0, 3).Select(Function(i) sheet.Columns(i).Caption))
+                                             Dim code As Control = screen.Controls.Find("uclAtamaDashiKamokuCode", True).Single()
+                                             code.Text = "131"
+                                             Validated(code)
+                                             found = sheet(1, sheet.ActivePosition.Row).Text & " " & sheet(2, sheet.ActivePosition.Row).Text
+                                         End Sub)
+        Assert.Empty(job.Errors)
+        Assert.Equal("使用,科目コード,科目名", headers)
+        Assert.Equal("131 普通預金", found)
+    End Sub
+
+    ''' <summary>01-34: a summary typed for an account on the association page, then 次へ: the next page opens and the summary is stored.</summary>
+    <Fact>
+    Public Sub TypedSummaryIsSavedOnNext()
+        Dim stored As Object = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            job.Run("mnuMsTekiyoInput", Sub(screen)
+                                            Dim code As Control = screen.Controls.Find("uclKamokuCode", True).First()
+                                            code.Text = "511"
+                                            Validated(code)
+                                            Dim list = DirectCast(screen.Controls.Find("dgdRensoTekiyo", True).Single(), MultiRowSheet)
+                                            ' Typed into the first line's summary cell, then Enter.
+                                            TypeInto(list, 0, 0, "URIAGE1")
+                                            GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list, New Object() {New KeyEventArgs(Keys.Enter)})
+                                            Application.DoEvents()
+                                            DirectCast(screen.Controls.Find("btnBaseMoveNext", True).Single(), Button).PerformClick()
+                                            Application.DoEvents()
+                                        End Sub)
+            stored = Scalar("SELECT Tekiyo FROM M_ZaiTekiyoRenso WHERE JimushoID = '0001' AND NaibuID = 1 AND Tekiyo = 'URIAGE1'")
+        Finally
+            Exec("DELETE FROM M_ZaiTekiyoRenso WHERE JimushoID = '0001' AND NaibuID = 1 AND Tekiyo = 'URIAGE1'")
+        End Try
+        Assert.Empty(job.Errors)
+        Assert.Equal("URIAGE1", stored)
+    End Sub
+
+    ''' <summary>01-38: the budget lists the P/L accounts; a month's amount typed for 売上高 is stored when the screen closes.</summary>
+    <Fact>
+    Public Sub BudgetAmountIsSavedForTheListedAccount()
+        Dim listed As String = Nothing
+        Dim stored As Object = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            job.Run("mnuMsNenkanYosanInput", Sub(screen)
+                                                 Dim sheet = DirectCast(screen.Controls.Find("shtYosan", True).Single(), Sheet)
+                                                 listed = String.Join(",", Enumerable.Range(0, sheet.MaxRows).Select(Function(i) sheet(0, i).Text))
+                                                 Dim r As Integer = Enumerable.Range(0, sheet.MaxRows).FirstOrDefault(Function(i) sheet(0, i).Text = "511")
+                                                 ' Column 3 is the period's first month (April).
+                                                 sheet(3, r).Value = 12345D
+                                                 screen.Close()
+                                                 Application.DoEvents()
+                                             End Sub)
+            stored = Scalar("SELECT Y.YosanGaku1 FROM M_ZaiYosan AS Y INNER JOIN M_ZaiKanjoKamoku AS K ON K.JimushoID = Y.JimushoID AND K.NaibuID = Y.NaibuID AND K.KamokuNaibuID = Y.KamokuNaibuID WHERE Y.JimushoID = '0001' AND Y.NaibuID = 1 AND Y.KiKbn = 1 AND K.KamokuCode = 511")
+        Finally
+            Exec("DELETE FROM M_ZaiYosan WHERE JimushoID = '0001' AND NaibuID = 1")
+        End Try
+        Assert.Empty(job.Errors)
+        Assert.Equal("511,611,741", listed)
+        Assert.Equal(12345D, CDec(stored))
+    End Sub
+
+    ''' <summary>01-40: a mark typed into the first box is stored when the screen is confirmed (the client's marks start unnamed).</summary>
+    <Fact>
+    Public Sub TypedConfirmationMarkIsSaved()
+        Dim stored As Object = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            job.Run("mnuMsKakuninMarkInput", Sub(screen)
+                                                 screen.Controls.Find("txtKakuninMarkName1", True).Single().Text = "A"
+                                                 DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                                 Application.DoEvents()
+                                             End Sub)
+            stored = Scalar("SELECT KakuninMarkName FROM M_ZaiKakuninMark WHERE JimushoID = '0001' AND NaibuID = 1 AND KakuninMarkNaibuID = 1")
+        Finally
+            Exec("UPDATE M_ZaiKakuninMark SET KakuninMarkName = '' WHERE JimushoID = '0001' AND NaibuID = 1")
+        End Try
+        Assert.Empty(job.Errors)
+        Assert.Equal("A", stored)
+    End Sub
+
+    ''' <summary>Types text into a grid's cell as its user does: the grid's view moves to the cell and takes the text (committed as a typed value).</summary>
+    Friend Shared Sub TypeInto(ByVal grid As GridBase, ByVal row As Integer, ByVal column As Integer, ByVal text As String)
+        Dim view = DirectCast(GetType(GridBase).GetProperty("View", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(grid), DataGridView)
+        view.CurrentCell = view(column, row)
+        Application.DoEvents()
+        view(column, row).Value = text
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>The Validated event a control raises when its user leaves it.</summary>
+    Friend Shared Sub Validated(ByVal control As Control)
+        Dim box As Control = If(control.Controls.Count > 0, control.Controls.Cast(Of Control)().FirstOrDefault(Function(c) TypeOf c Is TextBoxBase), Nothing)
+        For Each c As Control In New Control() {If(box, control), control}.Distinct()
+            GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+        Next
+        Application.DoEvents()
+    End Sub
+
+    Friend Shared Function Scalar(ByVal sql As String) As Object
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Using cmd As New SqlCommand(sql, con)
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    Friend Shared Sub Exec(ByVal sql As String)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Using cmd As New SqlCommand(sql, con)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+End Class
