@@ -33,6 +33,29 @@ Public Class PShKcJobTests
         Assert.Equal("1", stored)
     End Sub
 
+    ''' <summary>03-43: the grid shows its items and periods; an amount typed for the previous period is stored on 確認.</summary>
+    <Fact>
+    Public Sub PriorPeriodAmountIsSaved()
+        Dim headers As String = Nothing
+        Dim stored As Object = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            job.Run("mnuShZenkiZenZenkiInput", Sub(screen)
+                                                   Dim grid = DirectCast(screen.Controls.Find("dgdZenkiZenzenkiShohizei", True).Single(), MultiRowSheet)
+                                                   headers = grid.ColumnHeaders(2).Caption & "," & grid.ColumnHeaders(3).Caption & ":" & grid(0, 0, 0).Text
+                                                   PMsPage01JobTests.TypeInto(grid, 0, 2, "500000")
+                                                   DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                                   Application.DoEvents()
+                                               End Sub)
+            stored = PMsPage01JobTests.Scalar("SELECT KazeiHyojungaku FROM M_ZaiZenkiZenzenkiShohizeigaku WHERE JimushoID = '0001' AND NaibuID = 1 AND KiKbn = '2'")
+        Finally
+            PMsPage01JobTests.Exec("DELETE FROM M_ZaiZenkiZenzenkiShohizeigaku WHERE JimushoID = '0001' AND NaibuID = 1")
+        End Try
+        Assert.Empty(job.Errors)
+        Assert.Equal("前期,前々期:課税標準額", headers)
+        Assert.Equal(500000D, CDec(stored))
+    End Sub
+
     ''' <summary>03-34: with the months typed, F9 runs the summary without an error.</summary>
     <Fact>
     Public Sub AccountSummaryF9RunsForTheTypedMonths()
