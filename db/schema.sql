@@ -281,7 +281,7 @@ CREATE TABLE [M_CmmTorihikisaki] (
     CONSTRAINT [PK_M_CmmTorihikisaki] PRIMARY KEY ([JimushoID], [NaibuID], [InputNumber])
 );
 
--- M_CmmZaiKomonsakiBumonInfo: typed DataSet CZaiBumonHaifuShukeiOutputData.Designer.vb
+-- M_CmmZaiKomonsakiBumonInfo: typed DataSet CmmZaiKomonsakiBumonInfoData.Designer.vb (the department master; the report set of the same table name adds its own amount columns)
 CREATE TABLE [M_CmmZaiKomonsakiBumonInfo] (
     [BumonCode] nvarchar(20) NULL,
     [KyotsuhiBumon] nvarchar(100) NULL,
@@ -297,19 +297,6 @@ CREATE TABLE [M_CmmZaiKomonsakiBumonInfo] (
     [Furigana] nvarchar(100) NULL,
     [HaifuGakuKbn] nvarchar(2) NULL,
     [ProjectHaifuKijunCode] nvarchar(20) NULL,
-    [KamokuName] nvarchar(100) NULL,
-    [TogetsuKingaku1] nvarchar(100) NULL,
-    [RuikeiKingaku1] decimal(15,0) NULL,
-    [TogetsuKingaku2] nvarchar(100) NULL,
-    [RuikeiKingaku2] decimal(15,0) NULL,
-    [TogetsuKingaku3] nvarchar(100) NULL,
-    [RuikeiKingaku3] decimal(15,0) NULL,
-    [TogetsuKingaku4] nvarchar(100) NULL,
-    [RuikeiKingaku4] decimal(15,0) NULL,
-    [TogetsuKingaku5] nvarchar(100) NULL,
-    [RuikeiKingaku5] decimal(15,0) NULL,
-    [TogetsuKingaku6] nvarchar(100) NULL,
-    [RuikeiKingaku6] decimal(15,0) NULL,
     [MasterKbn] nvarchar(2) NULL,
     [TimeStampDate] datetime NULL,
     [ActionKbn] nvarchar(2) NULL,

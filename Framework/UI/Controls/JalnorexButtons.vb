@@ -173,6 +173,9 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Public Sub New()
             MyBase.New()
             Me.TabStop = False
+            ' A function key acts on the control that has the focus (a sheet's row keys on its active row): pressing
+            ' its button leaves the focus there, as the F-key itself does.
+            Me.SetStyle(ControlStyles.Selectable, False)
         End Sub
 
         Public Property FunctionImage As Image

@@ -141,7 +141,11 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             RefreshGuide()
             m_GuideForm.SetGuidePosition()
             Dim anchor As Control = If(TargetControl, CType(TargetMRowSheet, Control))
-            If Not m_GuideForm.Visible Then m_GuideForm.Show(If(anchor IsNot Nothing, anchor.FindForm(), Nothing))
+            If Not m_GuideForm.Visible Then
+                m_GuideForm.Show(If(anchor IsNot Nothing, anchor.FindForm(), Nothing))
+                ' Mono activates a form it shows: the focus goes back to the field the user types in
+                If anchor IsNot Nothing AndAlso m_GuideForm.ContainsFocus Then anchor.FindForm()?.Activate() : anchor.Focus()
+            End If
             FollowTarget()
         End Sub
 
@@ -161,8 +165,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         ''' </summary>
         Private Sub FollowTarget()
             Dim sheet As JalnorexSheetEx = DgdGuide
-            If sheet Is Nothing OrElse TargetControl Is Nothing OrElse Not isPrefixSearch Then Return
-            Dim text As String = TargetControl.Text
+            If sheet Is Nothing OrElse (TargetControl Is Nothing AndAlso TargetCell() Is Nothing) OrElse Not isPrefixSearch Then Return
+            Dim text As String = If(TargetControl IsNot Nothing, TargetControl.Text, TargetCell().Text)
             m_RowTaken = False
             If text <> "" AndAlso GuideView.Table IsNot Nothing AndAlso DataIndexTargetCode >= 0 AndAlso DataIndexTargetCode < GuideView.Table.Columns.Count Then
                 ' 現在行が合えばそのまま(一覧で選んだ行のコードが入力欄に入ったとき)
@@ -182,6 +186,12 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             End If
             m_PlacedRow = sheet.ActivePosition.Row
         End Sub
+
+        ''' <summary>入力欄のない、複数行シートのセルに付くガイドの、そのセル(TargetMRowSheet の TargetMRowSheetPosition)</summary>
+        Private Function TargetCell() As MCell
+            If TargetControl IsNot Nothing OrElse TargetMRowSheet Is Nothing OrElse Not TypeOf TargetMRowSheetPosition Is MPosition Then Return Nothing
+            Return TargetMRowSheet(DirectCast(TargetMRowSheetPosition, MPosition))
+        End Function
 
         ''' <summary>GuideView の内容で一覧を作り直します</summary>
         Public Sub RefreshGuide()
@@ -254,14 +264,17 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
         ''' <summary>
         ''' ガイドを閉じます。表示中で一覧に現在行があれば、その行だけを持つデータを返します(なければ Nothing)。
-        ''' 入力欄に付く前方一致のガイドでは、その行が入力欄の文字に合う行か、一覧で選ばれた行のときだけです。
+        ''' 入力欄(またはコードが打たれたシートのセル)に付く前方一致のガイドでは、その行が入力欄の文字に合う行か、一覧で選ばれた行のときだけです。
         ''' </summary>
         Public Function DeleteGuide() As DataSet
             Dim result As DataSet = Nothing
             Dim sheet As JalnorexSheetEx = DgdGuide
             If sheet IsNot Nothing AndAlso m_GuideForm.Visible Then
+                ' シートのセルに打たれたコードは、閉じるときに一覧の行を合わせます(空のセルでは一覧の現在行のまま)
+                Dim cell As MCell = TargetCell()
+                If cell IsNot Nothing AndAlso cell.Text <> "" Then FollowTarget()
                 Dim r As Integer = sheet.ActivePosition.Row
-                Dim follows As Boolean = TargetControl IsNot Nothing AndAlso isPrefixSearch
+                Dim follows As Boolean = (TargetControl IsNot Nothing OrElse (cell IsNot Nothing AndAlso cell.Text <> "")) AndAlso isPrefixSearch
                 If r >= 0 AndAlso r < GuideView.Count AndAlso (Not follows OrElse m_RowTaken OrElse r <> m_PlacedRow) Then
                     Dim table As DataTable = GuideView.Table.Clone()
                     table.ImportRow(GuideView(r).Row)
@@ -372,6 +385,16 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Me.Controls.Add(DgdGuide)
             Me.Controls.AddRange(New Control() {cmbNarrow, btnAddGuide, dgdBook, btnOK, btnCancel, lblReset, guideTipLabel})
         End Sub
+
+        ''' <summary>
+        ''' ガイドは開いてもフォーカスを取りません: 利用者は入力欄・セルに打ち続け、画面がその Enter でガイドの行を取ります
+        ''' (一覧をクリックしたときはガイドに移ります)。
+        ''' </summary>
+        Protected Overrides ReadOnly Property ShowWithoutActivation As Boolean
+            Get
+                Return True
+            End Get
+        End Property
 
         ''' <summary>ガイドの対象(入力欄・シート)の下に画面を置きます</summary>
         Public Sub SetGuidePosition()

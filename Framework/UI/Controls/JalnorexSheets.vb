@@ -501,6 +501,14 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         End Property
 
         Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
+            ' Enter と Tab は、入力中の値をセルに確定してから、まずシートの KeyDown に渡します(画面がセルを自分で
+            ' 移して Handled にしたときは、シートは動かしません)。
+            If (keyData And Keys.KeyCode) = Keys.Enter OrElse (keyData And Keys.KeyCode) = Keys.Tab Then
+                EditState = False
+                Dim e As New KeyEventArgs(keyData)
+                OnKeyDown(e)
+                If e.Handled Then Return True
+            End If
             If SheetKeys.Process(Me, keyData, Controller, EnterMoveDirection = Direction.Down) Then Return True
             Return MyBase.ProcessCmdKey(msg, keyData)
         End Function
@@ -536,7 +544,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
         ''' <summary>
         ''' アクティブな行の名称のセルを、その行の階層 L(空は 0)に合わせて結合し直します:
-        ''' 名称の最初の列 + 最大の階層 - L の列から、名称の最後の列(最初の列 + 列の数)までです。
+        ''' 名称の最初の列 + 最大の階層 - L の列から、階層 0 の名称の列数だけ続く最後の列
+        ''' (最初の列 + 最大の階層 + 列の数 - 1)までです。
         ''' </summary>
         Public Sub SetCellMerge()
             Dim row As Integer = ActivePosition.Row
@@ -544,7 +553,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Dim level As Integer
             Integer.TryParse(Convert.ToString(Me(m_LevelColumn, row).Value), level)
             level = Math.Max(0, Math.Min(m_MaxLevel, level))
-            Dim lastColumn As Integer = m_NameStartColumn + m_NameColumnCount
+            Dim lastColumn As Integer = m_NameStartColumn + m_MaxLevel + m_NameColumnCount - 1
             UnMerge(New Range(m_NameStartColumn, row, lastColumn, row))
             Merge(New Range(m_NameStartColumn + m_MaxLevel - level, row, lastColumn, row))
         End Sub
@@ -745,6 +754,14 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         End Property
 
         Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
+            ' Enter と Tab は、入力中の値をセルに確定してから、まずシートの KeyDown に渡します(画面がセルを自分で
+            ' 移して Handled にしたときは、シートは動かしません)。
+            If (keyData And Keys.KeyCode) = Keys.Enter OrElse (keyData And Keys.KeyCode) = Keys.Tab Then
+                EditState = False
+                Dim e As New KeyEventArgs(keyData)
+                OnKeyDown(e)
+                If e.Handled Then Return True
+            End If
             If SheetKeys.Process(Me, keyData, Controller, EnterMoveDirection = Direction.Down) Then Return True
             Return MyBase.ProcessCmdKey(msg, keyData)
         End Function

@@ -296,11 +296,20 @@ Namespace GrapeCity.Win.ElTabelle
             If col IsNot Nothing AndAlso col.Lock AndAlso EditType = EditType.Protect Then Return False
             If c IsNot Nothing AndAlso (Not c.Enabled OrElse (c.Lock AndAlso EditType <> EditType.Normal)) Then Return False
             If c IsNot Nothing AndAlso c.Lock Then Return False
-            Return True
+            If TypeOf If(c IsNot Nothing AndAlso c.Editor IsNot Nothing, c.Editor, DefaultEditor(row, column)) Is Editors.ButtonEditor Then Return False
+            Return CanEnter(row, column)
+        End Function
+
+        ''' <summary>Whether a view cell can be made the current one by a move between cells (its column shown, the cell activatable)</summary>
+        Friend Overridable Function CanEnter(ByVal row As Integer, ByVal column As Integer) As Boolean
+            Dim c As Cell = FindCell(row, column)
+            Return View.Columns(column).Visible AndAlso (c Is Nothing OrElse c.CanActivate)
         End Function
 
         Private Sub View_CellValueNeeded(sender As Object, e As DataGridViewCellValueEventArgs) Handles View.CellValueNeeded
             Dim c As Cell = FindCell(e.RowIndex, e.ColumnIndex)
+            Dim button As Editors.ButtonEditor = TryCast(If(c IsNot Nothing AndAlso c.Editor IsNot Nothing, c.Editor, DefaultEditor(e.RowIndex, e.ColumnIndex)), Editors.ButtonEditor)
+            If button IsNot Nothing AndAlso (c Is Nothing OrElse c.Text = "") Then e.Value = button.Caption : Return
             If c Is Nothing Then Return
             If TypeOf c.Editor Is Editors.CheckBoxEditor Then
                 e.Value = If(c.Value Is Nothing OrElse IsDBNull(c.Value), "", If(CBool(c.Value), "■", "□"))
@@ -372,6 +381,7 @@ Namespace GrapeCity.Win.ElTabelle
                     c.Value = Not (c.Value IsNot Nothing AndAlso Not IsDBNull(c.Value) AndAlso CBool(c.Value))
                     OnCellEdited(e.RowIndex, e.ColumnIndex)
                 End If
+                If TypeOf If(c IsNot Nothing AndAlso c.Editor IsNot Nothing, c.Editor, DefaultEditor(e.RowIndex, e.ColumnIndex)) Is Editors.ButtonEditor Then OnButtonClicked(e.RowIndex, e.ColumnIndex)
                 OnGridCellClick(e.RowIndex, e.ColumnIndex, False)
             End If
             OnClick(EventArgs.Empty)
@@ -444,6 +454,9 @@ Namespace GrapeCity.Win.ElTabelle
         End Sub
 
         Protected Overridable Sub OnGridCellClick(ByVal row As Integer, ByVal column As Integer, ByVal doubleClick As Boolean)
+        End Sub
+        ''' <summary>A button cell was clicked</summary>
+        Protected Overridable Sub OnButtonClicked(ByVal row As Integer, ByVal column As Integer)
         End Sub
         ''' <summary>The user dragged a column to a new width</summary>
         Protected Overridable Sub OnUserColumnResized(ByVal column As Integer, ByVal width As Integer)
@@ -583,8 +596,13 @@ Namespace GrapeCity.Win.ElTabelle
             Dim r As Integer = CurrentRow + rows
             Dim c As Integer = CurrentColumn + columns
             If wrap Then
-                If c >= View.ColumnCount Then c = 0 : r += 1
-                If c < 0 Then c = View.ColumnCount - 1 : r -= 1
+                ' a move from cell to cell passes over the cells it can't enter
+                For tries As Integer = 0 To View.ColumnCount * View.RowCount
+                    If c >= View.ColumnCount Then c = 0 : r += 1
+                    If c < 0 Then c = View.ColumnCount - 1 : r -= 1
+                    If r < 0 OrElse r >= View.RowCount OrElse CanEnter(r, c) Then Exit For
+                    c += Math.Sign(columns)
+                Next
             End If
             r = Math.Max(0, Math.Min(View.RowCount - 1, r))
             c = Math.Max(0, Math.Min(View.ColumnCount - 1, c))
@@ -631,6 +649,7 @@ Namespace GrapeCity.Win.ElTabelle
             RowHeaders = New HeaderArea() With {.Owner = Me}
             AddHandler View.RowHeaderMouseClick, Sub(s, e) RowHeaders.OnHeaderClick(New ClickEventArgs(New Position(-1, e.RowIndex)))
             AddHandler View.ColumnHeaderMouseClick, Sub(s, e) ColumnHeaders.OnHeaderClick(New ClickEventArgs(New Position(e.ColumnIndex, -1)))
+            AddHandler View.CellPainting, AddressOf PaintMerged
         End Sub
 
         Public ReadOnly Property ColumnHeaders As HeaderArea
@@ -733,16 +752,43 @@ Namespace GrapeCity.Win.ElTabelle
             End Set
         End Property
 
-        ''' <summary>Takes a range out of the merged ranges</summary>
+        ''' <summary>Takes the merged ranges that lie within a range out of the merged ranges</summary>
         Public Sub UnMerge(ByVal range As Range)
-            m_MergedRanges.RemoveAll(Function(m) m.LeftColumn = range.LeftColumn AndAlso m.TopRow = range.TopRow AndAlso m.RightColumn = range.RightColumn AndAlso m.BottomRow = range.BottomRow)
+            m_MergedRanges.RemoveAll(Function(m) m.LeftColumn >= range.LeftColumn AndAlso m.TopRow >= range.TopRow AndAlso m.RightColumn <= range.RightColumn AndAlso m.BottomRow <= range.BottomRow)
+            RefreshView()
         End Sub
 
         Private ReadOnly m_MergedRanges As New List(Of Range)()
 
-        ''' <summary>Merges a range of cells (kept in the list of merged ranges)</summary>
+        ''' <summary>Merges a range of cells (kept in the list of merged ranges; a one-row range is shown as one cell)</summary>
         Public Sub Merge(ByVal range As Range)
             m_MergedRanges.Add(range)
+            RefreshView()
+        End Sub
+
+        ''' <summary>Paints each cell of a merged one-row range as its part of one cell that shows the range's first cell</summary>
+        Private Sub PaintMerged(ByVal sender As Object, ByVal e As DataGridViewCellPaintingEventArgs)
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
+            Dim m As Range = m_MergedRanges.LastOrDefault(Function(r) r.TopRow = e.RowIndex AndAlso r.BottomRow = e.RowIndex AndAlso r.LeftColumn < r.RightColumn AndAlso r.LeftColumn <= e.ColumnIndex AndAlso e.ColumnIndex <= r.RightColumn)
+            If m Is Nothing Then Return
+            Dim bounds As Rectangle = e.CellBounds
+            For c As Integer = m.LeftColumn To Math.Min(m.RightColumn, View.ColumnCount - 1)
+                If c = e.ColumnIndex OrElse Not View.Columns(c).Visible Then Continue For
+                If c < e.ColumnIndex Then bounds.X -= View.Columns(c).Width
+                bounds.Width += View.Columns(c).Width
+            Next
+            Dim first As DataGridViewCell = View(m.LeftColumn, e.RowIndex)
+            Dim selected As Boolean = View.CurrentCell IsNot Nothing AndAlso View.CurrentCell.RowIndex = e.RowIndex AndAlso View.CurrentCell.ColumnIndex >= m.LeftColumn AndAlso View.CurrentCell.ColumnIndex <= m.RightColumn
+            e.Graphics.SetClip(e.CellBounds)
+            Using back As New SolidBrush(If(selected, e.CellStyle.SelectionBackColor, e.CellStyle.BackColor)), line As New Pen(View.GridColor)
+                e.Graphics.FillRectangle(back, bounds)
+                e.Graphics.DrawLine(line, bounds.Left, bounds.Bottom - 1, bounds.Right - 1, bounds.Bottom - 1)
+                e.Graphics.DrawLine(line, bounds.Right - 1, bounds.Top, bounds.Right - 1, bounds.Bottom - 1)
+            End Using
+            TextRenderer.DrawText(e.Graphics, Convert.ToString(first.FormattedValue), e.CellStyle.Font, bounds,
+                                  If(selected, e.CellStyle.SelectionForeColor, e.CellStyle.ForeColor), TextFormatFlags.VerticalCenter Or TextFormatFlags.Left Or TextFormatFlags.EndEllipsis)
+            e.Graphics.ResetClip()
+            e.Handled = True
         End Sub
 
         ''' <summary>Whether locked cells are protected from editing</summary>
@@ -904,7 +950,7 @@ Namespace GrapeCity.Win.ElTabelle
                 Case ElTabelle.KeyAction.PreviousRow : MoveBy(-1, 0, False)
                 Case ElTabelle.KeyAction.NextColumn : MoveBy(0, 1, False)
                 Case ElTabelle.KeyAction.PreviousColumn : MoveBy(0, -1, False)
-                Case ElTabelle.KeyAction.ForwardCell : MoveBy(0, 1, True)
+                Case ElTabelle.KeyAction.ForwardCell, ElTabelle.KeyAction.Return : MoveBy(0, 1, True)
                 Case ElTabelle.KeyAction.BackwardCell : MoveBy(0, -1, True)
                 Case ElTabelle.KeyAction.EndEdit : EditState = False
                 Case ElTabelle.KeyAction.BeginEdit : EditState = True
@@ -1021,6 +1067,10 @@ Namespace GrapeCity.Win.ElTabelle
 
         Protected Overrides Sub OnGridEnteredCell(row As Integer, column As Integer)
             RaiseEvent EnteredCell(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub OnButtonClicked(row As Integer, column As Integer)
+            RaiseEvent CellNotify(Me, New CellNotifyEventArgs(New Position(column, row), CellNotifyEvents.ButtonClicked))
         End Sub
 
         Protected Overrides Sub OnCellEdited(row As Integer, column As Integer)
@@ -1525,6 +1575,11 @@ Namespace GrapeCity.Win.ElTabelle
             Return MyBase.DefaultEditor(row, column)
         End Function
 
+        Friend Overrides Function CanEnter(ByVal row As Integer, ByVal column As Integer) As Boolean
+            Dim t As Cell = m_Template.Cells.FindTemplateCell(row Mod RowsPerMRow, column)
+            Return MyBase.CanEnter(row, column) AndAlso (t Is Nothing OrElse t.CanActivate)
+        End Function
+
         <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
         Public Property Template As Template
             Get
@@ -1741,6 +1796,7 @@ Namespace GrapeCity.Win.ElTabelle
                 Case MKeyAction.Down : MoveBy(1, 0, False)
                 Case MKeyAction.Left : MoveBy(0, -1, False)
                 Case MKeyAction.Right : MoveBy(0, 1, False)
+                Case MKeyAction.RightCell : MoveBy(0, 1, True)
                 Case MKeyAction.NextCell, MKeyAction.MTabNext, MKeyAction.Tab : MoveBy(0, 1, True)
                 Case MKeyAction.NextColumn : MoveBy(0, 1, False)
                 Case MKeyAction.RightMargin : MoveBy(0, GridColumnCount(), False)
@@ -1826,6 +1882,10 @@ Namespace GrapeCity.Win.ElTabelle
 
         Protected Overrides Sub OnGridEnteredCell(row As Integer, column As Integer)
             RaiseEvent EnteredCell(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub OnButtonClicked(row As Integer, column As Integer)
+            RaiseEvent CellNotify(Me, New MCellNotifyEventArgs(ToMPosition(row, column), CellNotifyEvents.ButtonClicked))
         End Sub
 
         Protected Overrides Sub OnCellEdited(row As Integer, column As Integer)
