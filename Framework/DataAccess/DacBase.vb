@@ -146,7 +146,24 @@ Namespace Jalnorex.Ixvorio.Framework.DataAccess
                     End If
                     Dim enforce As Boolean = ds.EnforceConstraints
                     ds.EnforceConstraints = False
-                    da.Fill(ds)
+                    If ds.Tables.Count > 1 Then
+                        ' 結果ごとに定義順のテーブルへ詰める。ただしそのテーブルが結果の最初の列を持たず、ほかのテーブルが
+                        ' 持つときはそのテーブルへ(レポート用のデータセットは、結果の表の前にマスタの表を持つことがある)
+                        Dim results As New DataSet()
+                        da.TableMappings.Clear()
+                        da.Fill(results)
+                        For i As Integer = 0 To results.Tables.Count - 1
+                            Dim result As DataTable = results.Tables(i)
+                            If i >= ds.Tables.Count Then ds.Tables.Add(result.Copy()) : Continue For
+                            Dim target As DataTable = ds.Tables(i)
+                            If result.Columns.Count > 0 AndAlso Not target.Columns.Contains(result.Columns(0).ColumnName) Then
+                                target = If(ds.Tables.Cast(Of DataTable)().FirstOrDefault(Function(t) t.Columns.Contains(result.Columns(0).ColumnName)), target)
+                            End If
+                            target.Load(result.CreateDataReader(), LoadOption.OverwriteChanges)
+                        Next
+                    Else
+                        da.Fill(ds)
+                    End If
                     Try
                         ds.EnforceConstraints = enforce
                     Catch ex As ConstraintException
