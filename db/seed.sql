@@ -469,3 +469,13 @@ INSERT INTO M_ZaiKazeiKbnSettei (JimushoID, SearchKariYoso1, SearchKariShikibets
 -- db/routines.sql UP_ZaiShGetShohizeiErrCheck, each named by what the routine checks (no name stands in the code)
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 63, N'1', N'課税区分未登録', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 63, N'2', N'税率適用期間外', N'zai01', N'2026-04-01');
+-- The allocation bases (KbnNameID 96, 013 ZaiBmHaifuritsuInputResultDac): code 0 none, 1-8 as ZaiFw2BumonHaifuritsuDac names them.
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 96, N'0', N'指定なし', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 96, N'1', N'配賦率指定', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 96, N'2', N'人数比率', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 96, N'3', N'面積比率', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 96, N'4', N'指定科目比率', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 96, N'5', N'売上高比率', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 96, N'6', N'売上原価比率', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 96, N'7', N'製造原価比率', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 96, N'8', N'販管費比率', N'zai01', N'2026-04-01');

@@ -10,6 +10,10 @@ Imports Jalnorex.Ixvorio.Zai.Fw2.DataAccess
 Public Class ZaiBmHaifuritsuInputResultDac
     Inherits ZaiDacBase
 
+    ' The allocation bases' KbnNameID: no code names it, so it has a value of its own that no other KbnNameID holds.
+    ' The screen lists its items by position as HaifuKijunCode 0-8 (the code's names of 1-8: ZaiFw2BumonHaifuritsuDac).
+    Private Const HaifuKijunKbnNameID As Integer = 96
+
     ''' <summary>
     ''' [ZAI.BM] 用途別配賦率入力マスタ抽出
     ''' </summary>
@@ -30,8 +34,8 @@ Public Class ZaiBmHaifuritsuInputResultDac
         resultData.BumonHaifuShukei = DirectCast(New ZaiFw2BumonHaifuShukeiDac().SelectInfoFw2WithBumonCode(jimushoID, naibuID, Nothing, Nothing, 0), ZaiBumonHaifuShukeiData)
         '[FW2]配賦率算出科目（科目コード付き）
         resultData.HaifuritsuSanshutsuKamoku = DirectCast(New ZaiFw2HaifuritsuSanshutsuKamokuDac().SelectInfoFw2WithKamokuCode(jimushoID, naibuID, Nothing, Nothing, 0), ZaiHaifuritsuSanshutsuKamokuData)
-        ' The KbnNameID of the allocation bases is named by no caller, so the list stays empty.
-        resultData.KbnNameInfo = New ZaiKbnNameInfoData
+        '[FW]配賦基準の区分名称
+        resultData.KbnNameInfo = DirectCast(New ZaiKbnNameInfoDac().SelectInfoFwKbnNameID(jimushoID, HaifuKijunKbnNameID, Nothing, Nothing, 0), ZaiKbnNameInfoData)
         '[FW]基本情報
         resultData.BasicInfoData = DirectCast(New ZaiBasicInfoDac().SelectInfo(jimushoID, naibuID, Nothing, Nothing, 0), ZaiBasicInfoData)
 

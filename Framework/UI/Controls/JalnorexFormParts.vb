@@ -386,6 +386,13 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Me.Controls.Add(bar)
         End Sub
 
+        ''' <summary>The progress shows over the screen without taking the focus from the control the user is in</summary>
+        Protected Overrides ReadOnly Property ShowWithoutActivation As Boolean
+            Get
+                Return True
+            End Get
+        End Property
+
         Public Property Title As String
             Get
                 Return Me.Text

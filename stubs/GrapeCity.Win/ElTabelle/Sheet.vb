@@ -321,6 +321,17 @@ Namespace GrapeCity.Win.ElTabelle
         Private Sub View_CellValuePushed(sender As Object, e As DataGridViewCellValueEventArgs) Handles View.CellValuePushed
             Dim c As Cell = GetCell(e.RowIndex, e.ColumnIndex)
             Dim s As String = If(e.Value Is Nothing, "", e.Value.ToString())
+            Dim combo As Editors.ComboBoxEditor = TryCast(If(c.Editor, DefaultEditor(e.RowIndex, e.ColumnIndex)), Editors.ComboBoxEditor)
+            If combo IsNot Nothing AndAlso s <> "" AndAlso Not combo.Items.Any(Function(i) i.Text = s) Then
+                ' a list cell takes the first item whose text begins with what was typed (a list that can't be
+                ' typed into keeps its value when none does)
+                Dim item As Editors.ComboItem = combo.Items.FirstOrDefault(Function(i) i.Text IsNot Nothing AndAlso i.Text.StartsWith(s.Trim(), StringComparison.Ordinal))
+                If item IsNot Nothing Then
+                    s = item.Text
+                ElseIf Not combo.Editable Then
+                    Return
+                End If
+            End If
             If TypeOf c.Editor Is Editors.NumberEditor Then
                 Dim d As Decimal
                 If s.Trim() = "" Then
@@ -1076,6 +1087,11 @@ Namespace GrapeCity.Win.ElTabelle
         Protected Overrides Sub OnCellEdited(row As Integer, column As Integer)
             Rows(row).Modified = True
             RaiseEvent CellNotify(Me, New CellNotifyEventArgs(New Position(column, row), CellNotifyEvents.DataValueChanged))
+            ' a check box or list cell also notifies the change of its editor's value
+            Dim editor As Object = If(FindCell(row, column)?.Editor, DefaultEditor(row, column))
+            If TypeOf editor Is Editors.CheckBoxEditor OrElse TypeOf editor Is Editors.ComboBoxEditor Then
+                RaiseEvent CellNotify(Me, New CellNotifyEventArgs(New Position(column, row), CellNotifyEvents.ValueChanged))
+            End If
             RaiseEvent ValueChanged(Me, New ValueChangedEventArgs() With {.Position = New Position(column, row)})
         End Sub
 
