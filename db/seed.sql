@@ -405,6 +405,9 @@ INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, 
 -- their element ids (KaribaraiShohizei / KariukeShohizei; 084 ZaiSwNikkeiHyoBusinessLogic reads row 0 of each)
 INSERT INTO M_ZaiKanjoKamoku (JimushoID, NaibuID, KamokuNaibuID, ShiyoKbn, KamokuCode, KamokuCodeChar, KamokuName, HyojiName, Furigana, KubunHenkoKbn, YosoKbn, KariKashiKbn, BSPLKbn, TotalHyoKbn, TotalGyoKbn, TotalLevelKbn, TotalSeifuKbn, ShukeisakiNaibuID, BumonShiyoKbn, ProjectShiyoKbn, KazeiKbn, ZeirituKbn, ZeiritsuHenkoKbn, InputKbn, SeikyuKbn, GokeiTenkiKbn, HojoShiyoKbn, SpaceHojoShiyoKbn, HojoNameTenkiKbn, HojoMeisaiOutputKbn, GuideDispKbn, ShuyoChangeKbn, LastUpdateUserID, LastUpdateTime, TokureiName) VALUES (N'0001', 1, 10, N'1', 191, N'191', N'仮払消費税', N'仮払消費税', N'', 0, N'B1', N'0', N'0', N'0', 0, 0, N'0', 0, 0, 0, 0, N'0', N'0', N'0', N'2', 0, 0, 0, 0, 0, N'1', 0, N'zai01', N'2026-04-01', N'');
 INSERT INTO M_ZaiKanjoKamoku (JimushoID, NaibuID, KamokuNaibuID, ShiyoKbn, KamokuCode, KamokuCodeChar, KamokuName, HyojiName, Furigana, KubunHenkoKbn, YosoKbn, KariKashiKbn, BSPLKbn, TotalHyoKbn, TotalGyoKbn, TotalLevelKbn, TotalSeifuKbn, ShukeisakiNaibuID, BumonShiyoKbn, ProjectShiyoKbn, KazeiKbn, ZeirituKbn, ZeiritsuHenkoKbn, InputKbn, SeikyuKbn, GokeiTenkiKbn, HojoShiyoKbn, SpaceHojoShiyoKbn, HojoNameTenkiKbn, HojoMeisaiOutputKbn, GuideDispKbn, ShuyoChangeKbn, LastUpdateUserID, LastUpdateTime, TokureiName) VALUES (N'0001', 1, 11, N'1', 341, N'341', N'仮受消費税', N'仮受消費税', N'', 0, N'C1', N'1', N'0', N'0', 0, 0, N'0', 0, 0, 0, 0, N'0', N'0', N'0', N'2', 0, 0, 0, 0, 0, N'1', 0, N'zai01', N'2026-04-01', N'');
+-- Department management (page 05) keeps its figures on the profit-and-loss accounts a user marks for department use in
+-- the account registration: sales, purchases and the fee account.
+UPDATE M_ZaiKanjoKamoku SET BumonShiyoKbn = 1 WHERE JimushoID = N'0001' AND NaibuID = 1 AND KamokuCode IN (511, 611, 741);
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'KaribaraiShohizei', N'B', N'0', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'KariukeShohizei', N'C', N'0', N'zai01', N'2026-04-01');
 -- the other account-group ranges the journal screens' account guide reads (089 ZaiFwImplantGuideKamoku: expenses, revenue,
@@ -469,6 +472,13 @@ INSERT INTO M_ZaiKazeiKbnSettei (JimushoID, SearchKariYoso1, SearchKariShikibets
 -- db/routines.sql UP_ZaiShGetShohizeiErrCheck, each named by what the routine checks (no name stands in the code)
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 63, N'1', N'課税区分未登録', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 63, N'2', N'税率適用期間外', N'zai01', N'2026-04-01');
+-- The budget quotation's bases (060 frmZaiBmYosanInyo: KbnNameID 51 this year, 52 next year), the cases 061
+-- ZaiMsYosanJissekiInyoLogic.BumonJissekiInyo works out (the screen's names for 4 and 5).
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 51, N'1', N'前期実績推定値', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 52, N'2', N'前期実績', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 52, N'3', N'当期予算', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 52, N'4', N'当期実績＋前期実績', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 52, N'5', N'当期実績＋当期予算', N'zai01', N'2026-04-01');
 -- The allocation bases (KbnNameID 96, 013 ZaiBmHaifuritsuInputResultDac): code 0 none, 1-8 as ZaiFw2BumonHaifuritsuDac names them.
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 96, N'0', N'指定なし', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 96, N'1', N'配賦率指定', N'zai01', N'2026-04-01');

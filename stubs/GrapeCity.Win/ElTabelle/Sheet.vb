@@ -240,6 +240,12 @@ Namespace GrapeCity.Win.ElTabelle
             Next
         End Sub
 
+        ''' <summary>The editor of a view cell: its own, else its column's or template's (none made for it)</summary>
+        Friend Function EditorAt(ByVal row As Integer, ByVal column As Integer) As Object
+            Dim c As Cell = FindCell(row, column)
+            Return If(If(c IsNot Nothing, c.OwnEditor, Nothing), DefaultEditor(row, column))
+        End Function
+
         Friend Overridable Function DefaultEditor(ByVal row As Integer, ByVal column As Integer) As Object
             Dim col As Column = Columns.Find(column)
             Return If(col Is Nothing, Nothing, col.Editor)
@@ -296,19 +302,20 @@ Namespace GrapeCity.Win.ElTabelle
             If col IsNot Nothing AndAlso col.Lock AndAlso EditType = EditType.Protect Then Return False
             If c IsNot Nothing AndAlso (Not c.Enabled OrElse (c.Lock AndAlso EditType <> EditType.Normal)) Then Return False
             If c IsNot Nothing AndAlso c.Lock Then Return False
-            If TypeOf If(c IsNot Nothing AndAlso c.Editor IsNot Nothing, c.Editor, DefaultEditor(row, column)) Is Editors.ButtonEditor Then Return False
+            If TypeOf EditorAt(row, column) Is Editors.ButtonEditor Then Return False
             Return CanEnter(row, column)
         End Function
 
         ''' <summary>Whether a view cell can be made the current one by a move between cells (its column shown, the cell activatable)</summary>
         Friend Overridable Function CanEnter(ByVal row As Integer, ByVal column As Integer) As Boolean
             Dim c As Cell = FindCell(row, column)
-            Return View.Columns(column).Visible AndAlso (c Is Nothing OrElse c.CanActivate)
+            Dim col As Column = Columns.Find(column)
+            Return View.Columns(column).Visible AndAlso (col Is Nothing OrElse col.CanActivate) AndAlso (c Is Nothing OrElse c.CanActivate)
         End Function
 
         Private Sub View_CellValueNeeded(sender As Object, e As DataGridViewCellValueEventArgs) Handles View.CellValueNeeded
             Dim c As Cell = FindCell(e.RowIndex, e.ColumnIndex)
-            Dim button As Editors.ButtonEditor = TryCast(If(c IsNot Nothing AndAlso c.Editor IsNot Nothing, c.Editor, DefaultEditor(e.RowIndex, e.ColumnIndex)), Editors.ButtonEditor)
+            Dim button As Editors.ButtonEditor = TryCast(EditorAt(e.RowIndex, e.ColumnIndex), Editors.ButtonEditor)
             If button IsNot Nothing AndAlso (c Is Nothing OrElse c.Text = "") Then e.Value = button.Caption : Return
             If c Is Nothing Then Return
             If TypeOf c.Editor Is Editors.CheckBoxEditor Then
@@ -321,7 +328,7 @@ Namespace GrapeCity.Win.ElTabelle
         Private Sub View_CellValuePushed(sender As Object, e As DataGridViewCellValueEventArgs) Handles View.CellValuePushed
             Dim c As Cell = GetCell(e.RowIndex, e.ColumnIndex)
             Dim s As String = If(e.Value Is Nothing, "", e.Value.ToString())
-            Dim combo As Editors.ComboBoxEditor = TryCast(If(c.Editor, DefaultEditor(e.RowIndex, e.ColumnIndex)), Editors.ComboBoxEditor)
+            Dim combo As Editors.ComboBoxEditor = TryCast(EditorAt(e.RowIndex, e.ColumnIndex), Editors.ComboBoxEditor)
             If combo IsNot Nothing AndAlso s <> "" AndAlso Not combo.Items.Any(Function(i) i.Text = s) Then
                 ' a list cell takes the first item whose text begins with what was typed (a list that can't be
                 ' typed into keeps its value when none does)
@@ -392,7 +399,7 @@ Namespace GrapeCity.Win.ElTabelle
                     c.Value = Not (c.Value IsNot Nothing AndAlso Not IsDBNull(c.Value) AndAlso CBool(c.Value))
                     OnCellEdited(e.RowIndex, e.ColumnIndex)
                 End If
-                If TypeOf If(c IsNot Nothing AndAlso c.Editor IsNot Nothing, c.Editor, DefaultEditor(e.RowIndex, e.ColumnIndex)) Is Editors.ButtonEditor Then OnButtonClicked(e.RowIndex, e.ColumnIndex)
+                If TypeOf EditorAt(e.RowIndex, e.ColumnIndex) Is Editors.ButtonEditor Then OnButtonClicked(e.RowIndex, e.ColumnIndex)
                 OnGridCellClick(e.RowIndex, e.ColumnIndex, False)
             End If
             OnClick(EventArgs.Empty)
@@ -1088,7 +1095,7 @@ Namespace GrapeCity.Win.ElTabelle
             Rows(row).Modified = True
             RaiseEvent CellNotify(Me, New CellNotifyEventArgs(New Position(column, row), CellNotifyEvents.DataValueChanged))
             ' a check box or list cell also notifies the change of its editor's value
-            Dim editor As Object = If(FindCell(row, column)?.Editor, DefaultEditor(row, column))
+            Dim editor As Object = EditorAt(row, column)
             If TypeOf editor Is Editors.CheckBoxEditor OrElse TypeOf editor Is Editors.ComboBoxEditor Then
                 RaiseEvent CellNotify(Me, New CellNotifyEventArgs(New Position(column, row), CellNotifyEvents.ValueChanged))
             End If

@@ -606,6 +606,34 @@ Namespace GrapeCity.Win.Input
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return m_Items.GetEnumerator()
         End Function
+        ''' <summary>Adds an item; a text becomes an item that shows it</summary>
+        Public Function Add(ByVal item As Object) As Integer
+            Return m_Items.Add(AsItem(item))
+        End Function
+        Public Sub AddRange(ByVal items As Object())
+            m_Items.AddRange(items.Select(Function(i) AsItem(i)).ToArray())
+        End Sub
+        Public Sub Insert(ByVal index As Integer, ByVal item As Object)
+            m_Items.Insert(index, AsItem(item))
+        End Sub
+        Public Sub Clear()
+            m_Items.Clear()
+        End Sub
+        Public Sub Remove(ByVal item As Object)
+            m_Items.Remove(item)
+        End Sub
+        Public Sub RemoveAt(ByVal index As Integer)
+            m_Items.RemoveAt(index)
+        End Sub
+        Public Function IndexOf(ByVal item As Object) As Integer
+            Return m_Items.IndexOf(item)
+        End Function
+        Public Function Contains(ByVal item As Object) As Boolean
+            Return m_Items.Contains(item)
+        End Function
+        Private Shared Function AsItem(ByVal item As Object) As Object
+            Return If(TypeOf item Is String, New ListItem() With {.Text = CStr(item)}, item)
+        End Function
         Public Shared Narrowing Operator CType(ByVal items As ComboBox.ObjectCollection) As ListItemCollectionBase
             Return If(items Is Nothing, Nothing, New ListItemCollectionBase(items))
         End Operator
@@ -625,6 +653,16 @@ Namespace GrapeCity.Win.Input
     ''' <summary>選択入力欄(コンボボックス)の基本。Value は選択項目の値です</summary>
     Public Class Combo
         Inherits System.Windows.Forms.ComboBox
+
+        Private m_ListItems As ListItemCollection
+        ''' <summary>項目の一覧(項目として返します。文字を加えるとその文字を表示する項目になります)</summary>
+        <System.ComponentModel.Browsable(False), System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Hidden)>
+        Public Shadows ReadOnly Property Items As ListItemCollection
+            Get
+                If m_ListItems Is Nothing Then m_ListItems = New ListItemCollection(MyBase.Items)
+                Return m_ListItems
+            End Get
+        End Property
         ''' <summary>選択項目の値(項目がなければ文字)</summary>
         Public Overridable Property Value As Object
             Get
@@ -633,7 +671,7 @@ Namespace GrapeCity.Win.Input
             End Get
             Set(value As Object)
                 ' 値または表示文字が同じ項目があればそれを選びます(デザイナーは項目の表示文字を設定します)
-                Dim item As Object = Me.Items.Cast(Of Object)().FirstOrDefault(Function(x) TypeOf x Is ListItemBase AndAlso
+                Dim item As Object = MyBase.Items.Cast(Of Object)().FirstOrDefault(Function(x) TypeOf x Is ListItemBase AndAlso
                     (Object.Equals(DirectCast(x, ListItemBase).Value, value) OrElse (value IsNot Nothing AndAlso x.ToString() = value.ToString())))
                 If item IsNot Nothing Then
                     MyBase.SelectedItem = item
@@ -650,8 +688,8 @@ Namespace GrapeCity.Win.Input
             End Get
             Set(value As ListItem)
                 ' 項目の一覧にない項目(デザイナーが作る同じ内容の項目)は、値と表示文字が同じ一覧の項目を選びます
-                If value IsNot Nothing AndAlso Not Me.Items.Contains(value) Then
-                    MyBase.SelectedItem = Me.Items.Cast(Of Object)().FirstOrDefault(Function(x) TypeOf x Is ListItemBase AndAlso
+                If value IsNot Nothing AndAlso Not MyBase.Items.Contains(value) Then
+                    MyBase.SelectedItem = MyBase.Items.Cast(Of Object)().FirstOrDefault(Function(x) TypeOf x Is ListItemBase AndAlso
                         Object.Equals(DirectCast(x, ListItemBase).Value, value.Value) AndAlso x.ToString() = value.ToString())
                 Else
                     MyBase.SelectedItem = value
@@ -834,7 +872,6 @@ Namespace GrapeCity.Win.Input
         Public Property Enabled As Boolean = True
         Public Property Tag As Object
         Public Property Visible As Boolean = True
-
         ''' <summary>the List box holding this item: its check state is then the box's own</summary>
         Friend Owner As List
         Private m_Checked As Boolean
