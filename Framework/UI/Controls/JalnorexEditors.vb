@@ -377,7 +377,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         End Sub
 
         Protected Overrides Sub OnTextChanged(e As EventArgs)
-            If Not m_Showing AndAlso Me.Focused Then
+            ' 入力された文字も、画面が設定した文字(Text)も値になります
+            If Not m_Showing Then
                 Dim d As Decimal
                 Dim t As String = Me.Text.Replace(",", "")
                 If t = "" OrElse t = "-" Then
