@@ -8,6 +8,12 @@ Partial Public Class frmZaiCfChoseiKamokuInput
     ''' <summary>科目一覧シートを5列(区分列はコンボ)で始めます</summary>
     Protected Overrides Sub OnLoad(ByVal e As EventArgs)
         Me.shtChoseiKamokuList.MaxColumns = ColKamokuNaibuID + 1
+        Dim captions() As String = {"コード", "調整科目", "区分", "備考"}
+        Dim widths() As Integer = {60, 260, 200, 300}
+        For column As Integer = 0 To ColBiko
+            Me.shtChoseiKamokuList.ColumnHeaders(column, 0).Caption = captions(column)
+            Me.shtChoseiKamokuList.Columns(column).Width = widths(column)
+        Next
         Me.shtChoseiKamokuList.Columns(ColKamokuNaibuID).Hidden = True
         Me.shtChoseiKamokuList.Columns(ColKamokuKbn).Editor = New GrapeCity.Win.ElTabelle.Editors.ComboBoxEditor()
         MyBase.OnLoad(e)

@@ -359,7 +359,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             m_Showing = True
             Try
                 If Me.Focused OrElse DisplayFormat Is Nothing Then
-                    Me.Text = If(m_Value.HasValue, m_Value.Value.ToString(), "")
+                    ' 入力中は入力の書式(Format)で表示します(書式 "00" の区分 1 は "01")
+                    Me.Text = If(m_Value.HasValue, If(Format IsNot Nothing, Format.FormatValue(Me.Value), m_Value.Value.ToString()), "")
                 Else
                     Me.Text = DisplayFormat.FormatValue(Me.Value)
                 End If
