@@ -359,7 +359,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             m_Showing = True
             Try
                 If Me.Focused OrElse DisplayFormat Is Nothing Then
-                    Me.Text = If(m_Value.HasValue, m_Value.Value.ToString(), "")
+                    ' 入力中は入力の書式(Format)で表示します(書式 "00" の区分 1 は "01")
+                    Me.Text = If(m_Value.HasValue, If(Format IsNot Nothing, Format.FormatValue(Me.Value), m_Value.Value.ToString()), "")
                 Else
                     Me.Text = DisplayFormat.FormatValue(Me.Value)
                 End If
@@ -377,7 +378,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         End Sub
 
         Protected Overrides Sub OnTextChanged(e As EventArgs)
-            If Not m_Showing AndAlso Me.Focused Then
+            ' 入力された文字も、画面が設定した文字(Text)も値になります
+            If Not m_Showing Then
                 Dim d As Decimal
                 Dim t As String = Me.Text.Replace(",", "")
                 If t = "" OrElse t = "-" Then

@@ -397,6 +397,12 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Public Shadows Sub Close()
             If Not Me.IsDisposed Then Me.Hide()
         End Sub
+        ''' <summary>The progress shows over the screen without taking the focus from the control the user is in</summary>
+        Protected Overrides ReadOnly Property ShowWithoutActivation As Boolean
+            Get
+                Return True
+            End Get
+        End Property
 
         Public Property Title As String
             Get

@@ -262,6 +262,12 @@ Namespace GrapeCity.Win.ElTabelle
             Next
         End Sub
 
+        ''' <summary>The editor of a view cell: its own, else its column's or template's (none made for it)</summary>
+        Friend Function EditorAt(ByVal row As Integer, ByVal column As Integer) As Object
+            Dim c As Cell = FindCell(row, column)
+            Return If(If(c IsNot Nothing, c.OwnEditor, Nothing), DefaultEditor(row, column))
+        End Function
+
         Friend Overridable Function DefaultEditor(ByVal row As Integer, ByVal column As Integer) As Object
             Dim col As Column = Columns.Find(column)
             Return If(col Is Nothing, Nothing, col.Editor)
@@ -318,12 +324,20 @@ Namespace GrapeCity.Win.ElTabelle
             If col IsNot Nothing AndAlso col.Lock AndAlso EditType = EditType.Protect Then Return False
             If c IsNot Nothing AndAlso (Not c.Enabled OrElse (c.Lock AndAlso EditType <> EditType.Normal)) Then Return False
             If c IsNot Nothing AndAlso c.Lock Then Return False
-            Return True
+            If TypeOf EditorAt(row, column) Is Editors.ButtonEditor Then Return False
+            Return CanEnter(row, column)
+        End Function
+
+        ''' <summary>Whether a view cell can be made the current one by a move between cells (its column shown, the cell activatable)</summary>
+        Friend Overridable Function CanEnter(ByVal row As Integer, ByVal column As Integer) As Boolean
+            Dim c As Cell = FindCell(row, column)
+            Dim col As Column = Columns.Find(column)
+            Return View.Columns(column).Visible AndAlso (col Is Nothing OrElse col.CanActivate) AndAlso (c Is Nothing OrElse c.CanActivate)
         End Function
 
         Private Sub View_CellValueNeeded(sender As Object, e As DataGridViewCellValueEventArgs) Handles View.CellValueNeeded
             Dim c As Cell = FindCell(e.RowIndex, e.ColumnIndex)
-            Dim button As Editors.ButtonEditor = TryCast(If(c IsNot Nothing, c.Editor, DefaultEditor(e.RowIndex, e.ColumnIndex)), Editors.ButtonEditor)
+            Dim button As Editors.ButtonEditor = TryCast(EditorAt(e.RowIndex, e.ColumnIndex), Editors.ButtonEditor)
             If button IsNot Nothing Then
                 ' a button cell shows its caption (or the text its caller gave it)
                 e.Value = If(c IsNot Nothing AndAlso c.Text <> "", c.Text, If(button.Caption, ""))
@@ -340,6 +354,17 @@ Namespace GrapeCity.Win.ElTabelle
         Private Sub View_CellValuePushed(sender As Object, e As DataGridViewCellValueEventArgs) Handles View.CellValuePushed
             Dim c As Cell = GetCell(e.RowIndex, e.ColumnIndex)
             Dim s As String = If(e.Value Is Nothing, "", e.Value.ToString())
+            Dim combo As Editors.ComboBoxEditor = TryCast(EditorAt(e.RowIndex, e.ColumnIndex), Editors.ComboBoxEditor)
+            If combo IsNot Nothing AndAlso s <> "" AndAlso Not combo.Items.Any(Function(i) i.Text = s) Then
+                ' a list cell takes the first item whose text begins with what was typed (a list that can't be
+                ' typed into keeps its value when none does)
+                Dim item As Editors.ComboItem = combo.Items.FirstOrDefault(Function(i) i.Text IsNot Nothing AndAlso i.Text.StartsWith(s.Trim(), StringComparison.Ordinal))
+                If item IsNot Nothing Then
+                    s = item.Text
+                ElseIf Not combo.Editable Then
+                    Return
+                End If
+            End If
             If TypeOf c.Editor Is Editors.NumberEditor Then
                 Dim d As Decimal
                 If s.Trim() = "" Then
@@ -401,7 +426,7 @@ Namespace GrapeCity.Win.ElTabelle
                     OnCellEdited(e.RowIndex, e.ColumnIndex)
                     OnCheckChanged(e.RowIndex, e.ColumnIndex)
                 End If
-                If TypeOf If(c IsNot Nothing, c.Editor, DefaultEditor(e.RowIndex, e.ColumnIndex)) Is Editors.ButtonEditor AndAlso (c Is Nothing OrElse c.Enabled) Then
+                If TypeOf EditorAt(e.RowIndex, e.ColumnIndex) Is Editors.ButtonEditor AndAlso (c Is Nothing OrElse c.Enabled) Then
                     OnButtonClicked(e.RowIndex, e.ColumnIndex)
                 End If
                 OnGridCellClick(e.RowIndex, e.ColumnIndex, False)
@@ -622,8 +647,13 @@ Namespace GrapeCity.Win.ElTabelle
             Dim r As Integer = CurrentRow + rows
             Dim c As Integer = CurrentColumn + columns
             If wrap Then
-                If c >= View.ColumnCount Then c = 0 : r += 1
-                If c < 0 Then c = View.ColumnCount - 1 : r -= 1
+                ' a move from cell to cell passes over the cells it can't enter
+                For tries As Integer = 0 To View.ColumnCount * View.RowCount
+                    If c >= View.ColumnCount Then c = 0 : r += 1
+                    If c < 0 Then c = View.ColumnCount - 1 : r -= 1
+                    If r < 0 OrElse r >= View.RowCount OrElse CanEnter(r, c) Then Exit For
+                    c += Math.Sign(columns)
+                Next
             End If
             r = Math.Max(0, Math.Min(View.RowCount - 1, r))
             c = Math.Max(0, Math.Min(View.ColumnCount - 1, c))
@@ -670,6 +700,7 @@ Namespace GrapeCity.Win.ElTabelle
             RowHeaders = New HeaderArea() With {.Owner = Me}
             AddHandler View.RowHeaderMouseClick, Sub(s, e) RowHeaders.OnHeaderClick(New ClickEventArgs(New Position(-1, e.RowIndex)))
             AddHandler View.ColumnHeaderMouseClick, Sub(s, e) ColumnHeaders.OnHeaderClick(New ClickEventArgs(New Position(e.ColumnIndex, -1)))
+            AddHandler View.CellPainting, AddressOf PaintMerged
         End Sub
 
         Public ReadOnly Property ColumnHeaders As HeaderArea
@@ -772,16 +803,43 @@ Namespace GrapeCity.Win.ElTabelle
             End Set
         End Property
 
-        ''' <summary>Takes a range out of the merged ranges</summary>
+        ''' <summary>Takes the merged ranges that lie within a range out of the merged ranges</summary>
         Public Sub UnMerge(ByVal range As Range)
-            m_MergedRanges.RemoveAll(Function(m) m.LeftColumn = range.LeftColumn AndAlso m.TopRow = range.TopRow AndAlso m.RightColumn = range.RightColumn AndAlso m.BottomRow = range.BottomRow)
+            m_MergedRanges.RemoveAll(Function(m) m.LeftColumn >= range.LeftColumn AndAlso m.TopRow >= range.TopRow AndAlso m.RightColumn <= range.RightColumn AndAlso m.BottomRow <= range.BottomRow)
+            RefreshView()
         End Sub
 
         Private ReadOnly m_MergedRanges As New List(Of Range)()
 
-        ''' <summary>Merges a range of cells (kept in the list of merged ranges)</summary>
+        ''' <summary>Merges a range of cells (kept in the list of merged ranges; a one-row range is shown as one cell)</summary>
         Public Sub Merge(ByVal range As Range)
             m_MergedRanges.Add(range)
+            RefreshView()
+        End Sub
+
+        ''' <summary>Paints each cell of a merged one-row range as its part of one cell that shows the range's first cell</summary>
+        Private Sub PaintMerged(ByVal sender As Object, ByVal e As DataGridViewCellPaintingEventArgs)
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
+            Dim m As Range = m_MergedRanges.LastOrDefault(Function(r) r.TopRow = e.RowIndex AndAlso r.BottomRow = e.RowIndex AndAlso r.LeftColumn < r.RightColumn AndAlso r.LeftColumn <= e.ColumnIndex AndAlso e.ColumnIndex <= r.RightColumn)
+            If m Is Nothing Then Return
+            Dim bounds As Rectangle = e.CellBounds
+            For c As Integer = m.LeftColumn To Math.Min(m.RightColumn, View.ColumnCount - 1)
+                If c = e.ColumnIndex OrElse Not View.Columns(c).Visible Then Continue For
+                If c < e.ColumnIndex Then bounds.X -= View.Columns(c).Width
+                bounds.Width += View.Columns(c).Width
+            Next
+            Dim first As DataGridViewCell = View(m.LeftColumn, e.RowIndex)
+            Dim selected As Boolean = View.CurrentCell IsNot Nothing AndAlso View.CurrentCell.RowIndex = e.RowIndex AndAlso View.CurrentCell.ColumnIndex >= m.LeftColumn AndAlso View.CurrentCell.ColumnIndex <= m.RightColumn
+            e.Graphics.SetClip(e.CellBounds)
+            Using back As New SolidBrush(If(selected, e.CellStyle.SelectionBackColor, e.CellStyle.BackColor)), line As New Pen(View.GridColor)
+                e.Graphics.FillRectangle(back, bounds)
+                e.Graphics.DrawLine(line, bounds.Left, bounds.Bottom - 1, bounds.Right - 1, bounds.Bottom - 1)
+                e.Graphics.DrawLine(line, bounds.Right - 1, bounds.Top, bounds.Right - 1, bounds.Bottom - 1)
+            End Using
+            TextRenderer.DrawText(e.Graphics, Convert.ToString(first.FormattedValue), e.CellStyle.Font, bounds,
+                                  If(selected, e.CellStyle.SelectionForeColor, e.CellStyle.ForeColor), TextFormatFlags.VerticalCenter Or TextFormatFlags.Left Or TextFormatFlags.EndEllipsis)
+            e.Graphics.ResetClip()
+            e.Handled = True
         End Sub
 
         ''' <summary>Whether locked cells are protected from editing</summary>
@@ -943,7 +1001,7 @@ Namespace GrapeCity.Win.ElTabelle
                 Case ElTabelle.KeyAction.PreviousRow : MoveBy(-1, 0, False)
                 Case ElTabelle.KeyAction.NextColumn : MoveBy(0, 1, False)
                 Case ElTabelle.KeyAction.PreviousColumn : MoveBy(0, -1, False)
-                Case ElTabelle.KeyAction.ForwardCell : MoveBy(0, 1, True)
+                Case ElTabelle.KeyAction.ForwardCell, ElTabelle.KeyAction.Return : MoveBy(0, 1, True)
                 Case ElTabelle.KeyAction.BackwardCell : MoveBy(0, -1, True)
                 Case ElTabelle.KeyAction.EndEdit : EditState = False
                 Case ElTabelle.KeyAction.BeginEdit : EditState = True
@@ -1073,6 +1131,11 @@ Namespace GrapeCity.Win.ElTabelle
         Protected Overrides Sub OnCellEdited(row As Integer, column As Integer)
             Rows(row).Modified = True
             RaiseEvent CellNotify(Me, New CellNotifyEventArgs(New Position(column, row), CellNotifyEvents.DataValueChanged))
+            ' a check box or list cell also notifies the change of its editor's value
+            Dim editor As Object = EditorAt(row, column)
+            If TypeOf editor Is Editors.CheckBoxEditor OrElse TypeOf editor Is Editors.ComboBoxEditor Then
+                RaiseEvent CellNotify(Me, New CellNotifyEventArgs(New Position(column, row), CellNotifyEvents.ValueChanged))
+            End If
             RaiseEvent ValueChanged(Me, New ValueChangedEventArgs() With {.Position = New Position(column, row)})
         End Sub
 
@@ -1572,6 +1635,11 @@ Namespace GrapeCity.Win.ElTabelle
             Return MyBase.DefaultEditor(row, column)
         End Function
 
+        Friend Overrides Function CanEnter(ByVal row As Integer, ByVal column As Integer) As Boolean
+            Dim t As Cell = m_Template.Cells.FindTemplateCell(row Mod RowsPerMRow, column)
+            Return MyBase.CanEnter(row, column) AndAlso (t Is Nothing OrElse t.CanActivate)
+        End Function
+
         <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
         Public Property Template As Template
             Get
@@ -1788,6 +1856,7 @@ Namespace GrapeCity.Win.ElTabelle
                 Case MKeyAction.Down : MoveBy(1, 0, False)
                 Case MKeyAction.Left : MoveBy(0, -1, False)
                 Case MKeyAction.Right : MoveBy(0, 1, False)
+                Case MKeyAction.RightCell : MoveBy(0, 1, True)
                 Case MKeyAction.NextCell, MKeyAction.MTabNext, MKeyAction.Tab : MoveBy(0, 1, True)
                 Case MKeyAction.NextColumn : MoveBy(0, 1, False)
                 Case MKeyAction.RightMargin : MoveBy(0, GridColumnCount(), False)
