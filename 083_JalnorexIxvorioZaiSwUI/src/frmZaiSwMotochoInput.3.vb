@@ -149,12 +149,11 @@ Partial Public Class frmZaiSwMotochoInput
                 Return GetMotochoIndexShiwakeData(index)
             End If
 
-            Dim nextShiwakeData As DataRowView = GetNextShiwakeData(CurrentDenpyoIndex, False)
+            Dim nextShiwakeData As CZaiMotochoResultData.C_ZaiMotochoResultRow = GetNextShiwakeData(CurrentDenpyoIndex, False)
             If IsNothing(nextShiwakeData) Then
                 Return Nothing
             End If
-            Dim serialNumber As Integer = _
-                DirectCast(nextShiwakeData.Row, CZaiMotochoResultData.C_ZaiMotochoResultRow).SerialNumber
+            Dim serialNumber As Integer = nextShiwakeData.SerialNumber
 
             Return Me.ShiwakeInterfaceData.TannitsuInfoDs.C_ZaiTannitsuInfo.FirstOrDefault(Function(row) row.SerialNumber = serialNumber)
 

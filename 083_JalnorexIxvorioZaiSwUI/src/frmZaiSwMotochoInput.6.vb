@@ -36,10 +36,7 @@ Partial Public Class frmZaiSwMotochoInput
 
         '勘定科目
         Dim kamokuRow As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow _
-            = KanjoKamoku.M_ZaiKanjoKamoku.FirstOrDefault(Function(ed) _
-                                                                ed.HjNen = MyDataHolder.Nen _
-                                                            AndAlso ed.KessanKbn = MyDataHolder.KessanKubun _
-                                                            AndAlso ed.KanjoKamokuCode = MyDataHolder.KamokuCode.PadRight(5))
+            = KanjoKamoku.M_ZaiKanjoKamoku.FirstOrDefault(Function(ed) ed.KamokuCode = MyDataHolder.KamokuCode)
 
         ' When no account matches, the header debit/credit type and account ID keep their previous
         ' values. The same holds for the sub-account and department IDs below.
@@ -52,10 +49,8 @@ Partial Public Class frmZaiSwMotochoInput
         If MyDataHolder.ShoriKubun = 2 OrElse MyDataHolder.ShoriKubun = 4 Then
             Dim hojoRow As ZaiHojoKamokuData.M_ZaiHojoKamokuRow _
                 = HojoKamoku.M_ZaiHojoKamoku.FirstOrDefault(Function(ee) _
-                                                                    ee.HjNen = MyDataHolder.Nen _
-                                                                AndAlso ee.KessanKbn = MyDataHolder.KessanKubun _
-                                                                AndAlso ee.KanjoKamokuCode = MyDataHolder.KamokuCode _
-                                                                AndAlso ee.HojoKamokuCode = MyDataHolder.HojoCode)
+                                                                    ee.KamokuNaibuID = Me.ChoboKamokuNaibuID _
+                                                                AndAlso ee.HojoCode = MyDataHolder.HojoCode)
 
             If hojoRow IsNot Nothing Then
                 Me.ChoboHojoNaibuID = hojoRow.HojoNaibuID

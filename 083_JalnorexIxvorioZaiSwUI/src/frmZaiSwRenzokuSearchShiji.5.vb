@@ -9,6 +9,7 @@ Imports Jalnorex.Ixvorio.Framework.UI.ServiceGateway
 
 Imports Jalnorex.Ixvorio.Zai.Fw.Data
 Imports Jalnorex.Ixvorio.Zai.Fw.UI
+Imports Jalnorex.Ixvorio.Zai.Fw.Util
 Imports Jalnorex.Ixvorio.Zai.Fw2.Data
 Imports Jalnorex.Ixvorio.Zai.Fw2.UI
 Imports Jalnorex.Ixvorio.Zai.Sw.Data

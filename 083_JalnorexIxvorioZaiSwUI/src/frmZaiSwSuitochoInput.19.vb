@@ -537,7 +537,7 @@ Partial Public Class frmZaiSwSuitochoInput
 
 		'初期化
 		For cnt As Integer = 0 To 16
-			Me.IsCheckedTsuki(cnt) = False
+			Me.GetsujiButtonSelect(cnt) = False
 		Next '(chkTsuki) 月度チェックボックスコントロール配列
 
 		'選択された処理月と処理月数の情報に基づいた設定を行う
@@ -550,7 +550,7 @@ Partial Public Class frmZaiSwSuitochoInput
 				' and 6. If From is greater than To, no month is checked.
 				For cnt As Integer = zaimuDataHolder.FromShoriTsukisu To zaimuDataHolder.ToShoriTsukisu
 					'処理月数(1..12)のチェックを設定する
-					Me.IsCheckedTsuki(cnt) = True
+					Me.GetsujiButtonSelect(cnt) = True
 				Next
 
 				MyBase.GetsujiSelector1.DrawNowStateButton()
@@ -558,7 +558,7 @@ Partial Public Class frmZaiSwSuitochoInput
 				MyBase.GetsujiSelector1.ComboSelectItem = Me.ShoritsukiKbnStringGetsujiKessan
 				For cnt As Integer = zaimuDataHolder.FromShoriTsukisu To zaimuDataHolder.ToShoriTsukisu
 					'処理月数(1..12)のチェックを設定する
-					Me.IsCheckedTsuki(cnt) = True
+					Me.GetsujiButtonSelect(cnt) = True
 				Next
 
 				MyBase.GetsujiSelector1.DrawNowStateButton()

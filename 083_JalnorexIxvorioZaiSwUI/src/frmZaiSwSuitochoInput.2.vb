@@ -441,7 +441,7 @@ Partial Public Class frmZaiSwSuitochoInput
             Select Case MyBase.FormExpansionType
                 ' In normal expansion mode, a list panel under 120 pixels gets a guide area
                 ' 224 pixels high. Other modes keep the designer sizes.
-                Case FormExpansionMode.Normal
+                Case ZaiFwShiwakeInputBaseDataHolder.EnumExpansionType.NoExpansion
                     '仕訳リストエリアが小さい場合
                     If Me.pnlBaseList.Height < 120 Then
                         '仕訳ガイドエリア部分を大きくする

@@ -337,7 +337,7 @@ Partial Public Class frmZaiSwSuitochoInput
 
             ' The summary is updated before Modified is reset, so an exception here leaves
             ' Modified True.
-            Me.AddTokuteiKazeiShiireToTokiyo(Me.uclTekiyo, Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me.uclAitekataKazeiKbn.DBValue))
+            Me.AddTokuteiKazeiShiireToTokiyo(Me.uclTekiyo, Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me.uclAitekataKazeiKbn.DBValue), 0)
 
             Me.uclAitekataKazeiKbn.Modified = False
 
@@ -356,7 +356,7 @@ Partial Public Class frmZaiSwSuitochoInput
                 If Me.uclAitekataKazeiKbn.DBValue Is DBNull.Value AndAlso 1 < CurrentDenpyoIndex Then
                     Me.uclAitekataKazeiKbn.DBValue = PreShiwakeDenpyo.NAiteKazeiKbn
 
-                    Me.AddTokuteiKazeiShiireToTokiyo(Me.uclTekiyo, Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me.uclAitekataKazeiKbn.DBValue))
+                    Me.AddTokuteiKazeiShiireToTokiyo(Me.uclTekiyo, Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me.uclAitekataKazeiKbn.DBValue), 0)
 
                     'デフォルト設定
                     Dim ret As ZaiFw2KazeiKbnbetsuShohizeiKbnDefaultSetteiOutputData =
@@ -431,7 +431,7 @@ Partial Public Class frmZaiSwSuitochoInput
 
             ' On this path the summary is updated after the defaults, using the value the
             ' guide set.
-            Me.AddTokuteiKazeiShiireToTokiyo(Me.uclTekiyo, Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me.uclAitekataKazeiKbn.DBValue))
+            Me.AddTokuteiKazeiShiireToTokiyo(Me.uclTekiyo, Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me.uclAitekataKazeiKbn.DBValue), 0)
 
             Me.isForwardTabMove = True
             Me.isForwardTabMoveByEnter = True

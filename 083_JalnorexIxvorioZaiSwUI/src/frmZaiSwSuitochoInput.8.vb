@@ -98,7 +98,7 @@ Partial Public Class frmZaiSwSuitochoInput
                                     ' This reads the editor's current value rather than the guide
                                     ' row, so any change made by the invoice steps above is what
                                     ' gets added.
-                                    Me.AddTokuteiKazeiShiireToTokiyo(Me.uclTekiyo, NullReplace.NInt(Me.uclAitekataKazeiKbn.DBValue))
+                                    Me.AddTokuteiKazeiShiireToTokiyo(Me.uclTekiyo, NullReplace.NInt(Me.uclAitekataKazeiKbn.DBValue), 0)
                                 End If
                                 invoiceGuideDataCheck = True
                                 SetTekiyoTokureiName(selectRow.SeikyuKbn, selectRow.TokureiName)
@@ -145,7 +145,7 @@ Partial Public Class frmZaiSwSuitochoInput
                                     End If
                                 End If
                                 If Not selectRow.IsKazeiKbnNull Then
-                                    Me.AddTokuteiKazeiShiireToTokiyo(Me.uclTekiyo, NullReplace.NInt(Me.uclAitekataKazeiKbn.DBValue))
+                                    Me.AddTokuteiKazeiShiireToTokiyo(Me.uclTekiyo, NullReplace.NInt(Me.uclAitekataKazeiKbn.DBValue), 0)
                                 End If
                                 invoiceGuideDataCheck = True
                             End If
@@ -173,7 +173,7 @@ Partial Public Class frmZaiSwSuitochoInput
                                     End If
                                 End If
                                 If Not selectRow.IsKazeiKbnNull Then
-                                    Me.AddTokuteiKazeiShiireToTokiyo(Me.uclTekiyo, NullReplace.NInt(Me.uclAitekataKazeiKbn.DBValue))
+                                    Me.AddTokuteiKazeiShiireToTokiyo(Me.uclTekiyo, NullReplace.NInt(Me.uclAitekataKazeiKbn.DBValue), 0)
                                 End If
                                 invoiceGuideDataCheck = True
                             End If
@@ -214,7 +214,7 @@ Partial Public Class frmZaiSwSuitochoInput
                                     End If
                                 End If
                                 If Not selectRow.IsKazeiKbnNull Then
-                                    Me.AddTokuteiKazeiShiireToTokiyo(Me.uclTekiyo, NullReplace.NInt(Me.uclAitekataKazeiKbn.DBValue))
+                                    Me.AddTokuteiKazeiShiireToTokiyo(Me.uclTekiyo, NullReplace.NInt(Me.uclAitekataKazeiKbn.DBValue), 0)
                                 End If
                                 invoiceGuideDataCheck = True
                             End If
@@ -242,7 +242,7 @@ Partial Public Class frmZaiSwSuitochoInput
                                     End If
                                 End If
                                 If Not selectRow.IsKazeiKbnNull Then
-                                    Me.AddTokuteiKazeiShiireToTokiyo(Me.uclTekiyo, NullReplace.NInt(Me.uclAitekataKazeiKbn.DBValue))
+                                    Me.AddTokuteiKazeiShiireToTokiyo(Me.uclTekiyo, NullReplace.NInt(Me.uclAitekataKazeiKbn.DBValue), 0)
                                 End If
                                 invoiceGuideDataCheck = True
                             End If
