@@ -469,3 +469,41 @@ INSERT INTO M_ZaiKazeiKbnSettei (JimushoID, SearchKariYoso1, SearchKariShikibets
 -- db/routines.sql UP_ZaiShGetShohizeiErrCheck, each named by what the routine checks (no name stands in the code)
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 63, N'1', N'課税区分未登録', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 63, N'2', N'税率適用期間外', N'zai01', N'2026-04-01');
+
+-- the balance-sheet / profit-and-loss kind of the accounts: the code reads M_ZaiKanjoKamoku.BSPLKbn as 'B' and 'P'
+-- (083 frmZaiSwSuitochoInput.ValidChoboKamoku takes a cash book only on a 'B' account, 034 ZaiMsJissekiInyoKanjoKamokuDac
+-- and 024 ZaiFw2KanjoKamokuDac select the 'P' accounts, 054 the 'B' ones by YosoKbn); the rows above wrote '0' and '1'
+UPDATE M_ZaiKanjoKamoku SET BSPLKbn = CASE BSPLKbn WHEN '1' THEN 'P' ELSE 'B' END WHERE JimushoID = N'0001' AND BSPLKbn IN ('0', '1');
+
+-- the match and debit/credit kinds of the search screens' combos (058 frmZaiFw2HyojiShijiBase fills them from KbnNameID
+-- 12 to 20: the match kinds of input, rate, taxation and billing, then the debit/credit kinds of department, input,
+-- rate, taxation and billing; 003's department combo reads 16 as well): the item values and words of the same columns'
+-- combos in 017 frmZaiKcShiwakeErrorSearchPatternSettei.3.Designer and 089 frmZaiFwDetailedSlipSearch.2.Designer
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'12', N'0', N'一致', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'12', N'1', N'以外', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'13', N'0', N'一致', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'13', N'1', N'以外', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'14', N'0', N'一致', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'14', N'1', N'以外', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'15', N'0', N'一致', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'15', N'1', N'以外', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'16', N'0', N'借貸いずれか', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'16', N'1', N'借方のみ', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'16', N'2', N'貸方のみ', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'16', N'3', N'借貸両方', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'17', N'0', N'借貸いずれか', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'17', N'1', N'借方のみ', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'17', N'2', N'貸方のみ', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'17', N'3', N'借貸両方', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'18', N'0', N'借貸いずれか', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'18', N'1', N'借方のみ', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'18', N'2', N'貸方のみ', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'18', N'3', N'借貸両方', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'19', N'0', N'借貸いずれか', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'19', N'1', N'借方のみ', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'19', N'2', N'貸方のみ', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'19', N'3', N'借貸両方', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'20', N'0', N'借貸いずれか', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'20', N'1', N'借方のみ', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'20', N'2', N'貸方のみ', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'20', N'3', N'借貸両方', N'zai01', N'2026-04-01');
