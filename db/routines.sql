@@ -3620,6 +3620,10 @@ CREATE PROCEDURE UP_ZaiGtGetMotochoData
     @ColorSeikyuKbn nvarchar(2) = NULL,
     @DisableGokeiTenki bit = 0
 AS
+-- @FromTsuki and @ToTsuki are calendar months (13 the settlement), as the ledger screens pass them: their month counts,
+-- as ZaiGtMotochoLogic finds them (the month of the year, 0 for none)
+SET @FromTsuki = ISNULL((SELECT MIN(F.Tsukisu) FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS F WHERE F.KiKbn = CAST(@KiKbn AS int) AND F.Tsuki = @FromTsuki), 0);
+SET @ToTsuki = ISNULL((SELECT MIN(F.Tsukisu) FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS F WHERE F.KiKbn = CAST(@KiKbn AS int) AND F.Tsuki = @ToTsuki), 0);
 WITH Tsuki (Tsukisu, KikanFrom, KikanTo) AS (
     SELECT T.Tsukisu, T.KikanFrom, T.KikanTo
       FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS T

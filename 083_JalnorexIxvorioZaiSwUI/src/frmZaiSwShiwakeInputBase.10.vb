@@ -118,10 +118,10 @@ Partial Public Class frmZaiSwShiwakeInputBase
                     End If
             End Select
         Else
-            ' Any selector info row for the month, whatever its contents, is enough to return
-            ' True.
+            ' Another user's selector info row for the month is enough to return True (the
+            ' user's own row, as in GetsujiSelecterUpdate, is not another user's).
             Dim row = (From m In ShiwakeInputBaseDataHolder.OtherUserUpdateData.GetsujiSelecterData.T_ZaiGetsujiSelecterInfo
-                           Where m.Tsukisu = tsukisu).FirstOrDefault
+                           Where m.Tsukisu = tsukisu AndAlso m.UserID <> UserContext.User.UserID).FirstOrDefault
             If row Is Nothing Then
                 ' With no selector row, the month counts as edited by another user only if its
                 ' startup lock state is recorded as ANOTHER_USER_EDIT. A missing key or any

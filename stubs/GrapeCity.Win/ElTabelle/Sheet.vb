@@ -267,6 +267,8 @@ Namespace GrapeCity.Win.ElTabelle
             ' throws ArgumentOutOfRangeException when RowCount is set while it has no column
             If cols = 0 Then rws = 0
             If View.ColumnCount <> cols Then View.ColumnCount = cols
+            ' Mono's DataGridView moves a current cell out of the rows it removes to a row that may be gone too
+            If View.RowCount > rws AndAlso View.CurrentCell IsNot Nothing AndAlso View.CurrentCell.RowIndex >= rws Then View.CurrentCell = Nothing
             If View.RowCount <> rws Then View.RowCount = rws
             For i As Integer = 0 To cols - 1
                 Dim col As Column = Columns.Find(i)

@@ -646,6 +646,8 @@ Namespace GrapeCity.Win.Input
         <System.ComponentModel.Browsable(False), System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Hidden)>
         Public Shadows Property SelectedItem As ListItem
             Get
+                ' Items.Add of a text makes an item of that text
+                If TypeOf MyBase.SelectedItem Is String Then Return New ComboItem(CStr(MyBase.SelectedItem))
                 Return TryCast(MyBase.SelectedItem, ListItem)
             End Get
             Set(value As ListItem)

@@ -142,9 +142,9 @@ Friend Class BMenuJob
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) If(TypeOf c Is ZaiFwMenuButton, {DirectCast(c, ZaiFwMenuButton)}, MenuButtons(c)))
     End Function
 
-    ''' <summary>Presses a function key of the screen (on its function-key bar).</summary>
-    Public Shared Sub Press(screen As Form, key As Integer)
-        FunctionBar(screen).PerformFunctionKey(key, False)
+    ''' <summary>Presses a function key of the screen (on its function-key bar), with Shift when shift is True.</summary>
+    Public Shared Sub Press(screen As Form, key As Integer, Optional shift As Boolean = False)
+        FunctionBar(screen).PerformFunctionKey(key, shift)
         Application.DoEvents()
     End Sub
 
