@@ -2436,7 +2436,7 @@ CREATE TABLE [M_ZaiFintechMappingBankFile] (
     [SeikyuKbn] nvarchar(2) NULL,
     [Renban] int NULL,
     [DataType] nvarchar(2) NULL,
-    [InOutKbn] bit NULL,
+    [InOutKbn] nvarchar(2) NULL,
     [Summary] nvarchar(100) NULL,
     [SummaryConditions] nvarchar(100) NULL,
     [Tekiyo] nvarchar(100) NULL,

@@ -525,7 +525,7 @@ Partial Public Class CZaiSharedImportDataListData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiSharedImportDataListRow(ByVal ImageFilePath As String, ByVal ImageKey As String, ByVal FileName As String, ByVal UseImage As Integer, ByVal DataType As String, ByVal UniqueKey As String, ByVal IsAutoOCR As Boolean, ByVal DataTypeName As String, ByVal TradeDateWareki As String, ByVal TradeDate As Date, ByVal TradeName As String, ByVal AmauntOrCount As Integer, ByVal Unit As String, ByVal InvoiceNumber As String, ByVal UniqueKeyText As String, ByVal Status As String, ByVal UniqueKeyNumber As Integer, ByVal UniqueKeySubNumber As Integer) As C_ZaiSharedImportDataListRow
+        Public Overloads Function AddC_ZaiSharedImportDataListRow(ByVal ImageFilePath As String, ByVal ImageKey As String, ByVal FileName As String, ByVal UseImage As Integer, ByVal DataType As String, ByVal UniqueKey As String, ByVal IsAutoOCR As Boolean, ByVal DataTypeName As String, ByVal TradeDateWareki As String, ByVal TradeDate As String, ByVal TradeName As String, ByVal AmauntOrCount As Integer, ByVal Unit As String, ByVal InvoiceNumber As String, ByVal UniqueKeyText As String, ByVal Status As String, ByVal UniqueKeyNumber As Integer, ByVal UniqueKeySubNumber As Integer) As C_ZaiSharedImportDataListRow
             Dim rowC_ZaiSharedImportDataListRow As C_ZaiSharedImportDataListRow = CType(Me.NewRow,C_ZaiSharedImportDataListRow)
             Dim columnValuesArray() As Object = New Object() {ImageFilePath, ImageKey, FileName, UseImage, DataType, UniqueKey, IsAutoOCR, DataTypeName, TradeDateWareki, TradeDate, TradeName, AmauntOrCount, Unit, InvoiceNumber, UniqueKeyText, Status, UniqueKeyNumber, UniqueKeySubNumber}
             rowC_ZaiSharedImportDataListRow.ItemArray = columnValuesArray
@@ -597,7 +597,7 @@ Partial Public Class CZaiSharedImportDataListData
             MyBase.Columns.Add(Me.columnDataTypeName)
             Me.columnTradeDateWareki = New Global.System.Data.DataColumn("TradeDateWareki", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTradeDateWareki)
-            Me.columnTradeDate = New Global.System.Data.DataColumn("TradeDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTradeDate = New Global.System.Data.DataColumn("TradeDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTradeDate)
             Me.columnTradeName = New Global.System.Data.DataColumn("TradeName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTradeName)
@@ -980,10 +980,10 @@ Partial Public Class CZaiSharedImportDataListData
             End Set
         End Property
         
-        Public Property TradeDate() As Date
+        Public Property TradeDate() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableC_ZaiSharedImportDataList.TradeDateColumn.ColumnName),Date)
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiSharedImportDataList.TradeDateColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiSharedImportDataList' にある列 'TradeDate' の値は DBNull です。", e)
                 End Try

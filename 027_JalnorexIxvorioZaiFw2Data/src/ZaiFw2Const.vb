@@ -84,4 +84,27 @@ Public Class ZaiFw2Const
         End Enum
 
     End Class
+
+    ''' <summary>
+    ''' 共通取込
+    ''' </summary>
+    Public Class SharedImport
+        ''' <summary>
+        ''' 解析結果の画像種別("1" 領収書, "2" 請求書, "3" クレジット, "4" 通帳, "5" 帳簿, "0" 解析不能)。
+        ''' 文字列から変換し、I がその数値(取込一覧の ImageType 列に入れる値)。
+        ''' </summary>
+        Public Class ImageType
+            Public ReadOnly Property I As Integer
+
+            Private Sub New(ByVal value As Integer)
+                I = value
+            End Sub
+
+            Public Shared Narrowing Operator CType(ByVal value As String) As ImageType
+                Dim number As Integer
+                Integer.TryParse(value, number)
+                Return New ImageType(number)
+            End Operator
+        End Class
+    End Class
 End Class

@@ -49,4 +49,12 @@ Public Class ZaiFw2FintechAnalysisInstructData
     ''' 実行中の解析コマンド数
     ''' </summary>
     Public Property CommandRunningCount As Integer
+    ''' <summary>
+    ''' 解析結果の画像種別(解析結果の ImageType。解析できなかった時は "0")
+    ''' </summary>
+    Public Property ImageType As String
+    ''' <summary>
+    ''' 取込一覧の行番号(CZaiSharedImportDataListData の C_ZaiSharedImportDataListID)
+    ''' </summary>
+    Public Property ImageListID As Integer
 End Class

@@ -585,7 +585,7 @@ Partial Public Class ZaiFintechMappingBankFileData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiFintechMappingBankFileRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal BumonNaibuID As Integer, ByVal KamokuNaibuID As Integer, ByVal AccountKamokuNaibuID As Integer, ByVal HojoNaibuID As Integer, ByVal AccountHojoNaibuID As Integer, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date, ByVal InputKbn As String, ByVal ZeiritsuKbn As String, ByVal SeikyuKbn As String, ByVal Renban As Integer, ByVal DataType As String, ByVal InOutKbn As Boolean, ByVal Summary As String, ByVal SummaryConditions As String, ByVal Tekiyo As String, ByVal TekiyoConditions As String, ByVal RiyoStoreName As String, ByVal RiyoStoreConditions As String, ByVal TokureiName As String, ByVal KazeiKbn As Integer) As M_ZaiFintechMappingBankFileRow
+        Public Overloads Function AddM_ZaiFintechMappingBankFileRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal BumonNaibuID As Integer, ByVal KamokuNaibuID As Integer, ByVal AccountKamokuNaibuID As Integer, ByVal HojoNaibuID As Integer, ByVal AccountHojoNaibuID As Integer, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date, ByVal InputKbn As String, ByVal ZeiritsuKbn As String, ByVal SeikyuKbn As String, ByVal Renban As Integer, ByVal DataType As String, ByVal InOutKbn As String, ByVal Summary As String, ByVal SummaryConditions As String, ByVal Tekiyo As String, ByVal TekiyoConditions As String, ByVal RiyoStoreName As String, ByVal RiyoStoreConditions As String, ByVal TokureiName As String, ByVal KazeiKbn As Integer) As M_ZaiFintechMappingBankFileRow
             Dim rowM_ZaiFintechMappingBankFileRow As M_ZaiFintechMappingBankFileRow = CType(Me.NewRow,M_ZaiFintechMappingBankFileRow)
             Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, BumonNaibuID, KamokuNaibuID, AccountKamokuNaibuID, HojoNaibuID, AccountHojoNaibuID, RowVersion, LastUpdateUserID, LastUpdateTime, InputKbn, ZeiritsuKbn, SeikyuKbn, Renban, DataType, InOutKbn, Summary, SummaryConditions, Tekiyo, TekiyoConditions, RiyoStoreName, RiyoStoreConditions, TokureiName, KazeiKbn}
             rowM_ZaiFintechMappingBankFileRow.ItemArray = columnValuesArray
@@ -669,7 +669,7 @@ Partial Public Class ZaiFintechMappingBankFileData
             MyBase.Columns.Add(Me.columnRenban)
             Me.columnDataType = New Global.System.Data.DataColumn("DataType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDataType)
-            Me.columnInOutKbn = New Global.System.Data.DataColumn("InOutKbn", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnInOutKbn = New Global.System.Data.DataColumn("InOutKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnInOutKbn)
             Me.columnSummary = New Global.System.Data.DataColumn("Summary", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSummary)
@@ -1198,10 +1198,10 @@ Partial Public Class ZaiFintechMappingBankFileData
             End Set
         End Property
         
-        Public Property InOutKbn() As Boolean
+        Public Property InOutKbn() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NBool(Me(Me.tableM_ZaiFintechMappingBankFile.InOutKbnColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiFintechMappingBankFile.InOutKbnColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiFintechMappingBankFile' にある列 'InOutKbn' の値は DBNull です。", e)
                 End Try

@@ -50,7 +50,7 @@ Partial Public Class frmZaiFtReceiptDataImport
         If IsGenericList(pagesDataType) Then
             Dim vals As System.Collections.IEnumerable = CType(obj, System.Collections.IEnumerable)
 
-            For Each val In vals
+            For Each val As Object In vals
                 PagesVisit(val, AddPages)
             Next
 

@@ -887,7 +887,7 @@ PASSBOOK_END:
             DirectCast(
                 Sub()
 
-                End Sub, ai))
+                End Sub, Action))
 
         If dgdDataList.ActiveMRowIndex <> -1 Then
 

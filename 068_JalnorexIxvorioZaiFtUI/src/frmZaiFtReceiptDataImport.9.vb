@@ -83,7 +83,7 @@ Partial Public Class frmZaiFtReceiptDataImport
 
             Try
                 '＊＊＊　No.796終了　＊＊＊
-                requestFileInfo = analysisListData.C_ZaiSharedImportDataList.FirstOrDefault(Function(r) r.FileName = filePath)
+                requestFileInfo = analysisListData.C_ZaiSharedImportDataList.FirstOrDefault(Function(r) r.ImageFilePath = filePath)
                 '＊＊＊　No.796終了　＊＊＊
 
                 If File.Exists(filePath) Then

@@ -26,6 +26,9 @@ Partial Public Class frmZaiFtReceiptDataImport
     ''' <summary>タスクバーの進捗値を画面スレッドで設定するデリゲート</summary>
     Private Delegate Sub SetTaskbarProgressValueCallBack(ByVal value As Integer)
 
+    ''' <summary>解析スレッドから画面スレッドで実行する処理(引数なし)</summary>
+    Private Delegate Sub SetCallback()
+
     ''' <summary>未分割のPDFファイルと、分割を始める頁</summary>
     Private Class PdfImageData
         Public Property Path As String
@@ -41,6 +44,18 @@ Partial Public Class frmZaiFtReceiptDataImport
         Public uCount As UInteger
         Public dwTimeout As UInteger
     End Structure
+
+    ''' <summary>
+    ''' タスクバーのボタンを点滅させる(FlashWindowExNative)。user32 の無い環境(Mono)では何もしない。
+    ''' </summary>
+    Private Shared Function FlashWindowEx(ByRef pwfi As FLASHWINFO) As Boolean
+        Try
+            Return FlashWindowExNative(pwfi)
+        Catch ex As DllNotFoundException
+        Catch ex As EntryPointNotFoundException
+        End Try
+        Return False
+    End Function
 
     ''' <summary>タスクバーの進捗表示の状態(ITaskbarList3.SetProgressState)</summary>
     Private Enum TBPFLAG

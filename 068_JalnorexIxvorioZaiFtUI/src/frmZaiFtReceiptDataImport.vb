@@ -459,7 +459,7 @@ Partial Public Class frmZaiFtReceiptDataImport
     ''' the call, not whether flashing started.
     ''' </summary>
     <DllImport("user32.dll", EntryPoint:="FlashWindowEx")> _
-    Private Shared Function FlashWindowEx(ByRef pwfi As FLASHWINFO) As Boolean
+    Private Shared Function FlashWindowExNative(ByRef pwfi As FLASHWINFO) As Boolean
     End Function
 
 #End Region

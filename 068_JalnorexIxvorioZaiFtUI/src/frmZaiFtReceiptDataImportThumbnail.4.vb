@@ -457,7 +457,7 @@ Partial Public Class frmZaiFtReceiptDataImportThumbnail
         pageMove.FixGuideText = fixGuideThumbnailMovePageText
         AddHandler pageMove.FocusEvent, AddressOf ImageFocusEvent
 
-        AddHandler pageMove.PageMove, AddressOf PageMove
+        AddHandler pageMove.PageMove, AddressOf Me.PageMove
 
         Me.pnlThumbnail.Controls.Add(pageMove)
 

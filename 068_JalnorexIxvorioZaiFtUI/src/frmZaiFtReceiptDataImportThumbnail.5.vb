@@ -334,7 +334,7 @@ Partial Class frmZaiFtReceiptDataImportThumbnail
                 Else
                     If imageHashValue IsNot Nothing AndAlso
                         imageHashValue.Length <> 1 Then
-                        Dim isImageKaiten As Zai.Fw.Data.ZaiShiwakeDenpyoExtensionData.M_ZaiShiwakeDenpyoExtensionRow = (ReceiptImportData.ShiwakeDenpyoExtensionData.M_ZaiShiwakeDenpyoExtension.FirstOrDefault(Function(dr) dr.ImageHash = imageHashValue))
+                        Dim isImageKaiten As Zai.Fw.Data.ZaiShiwakeDenpyoExtensionData.M_ZaiShiwakeDenpyoExtensionRow = (ReceiptImportData.ShiwakeDenpyoExtensionData.M_ZaiShiwakeDenpyoExtension.FirstOrDefault(Function(dr) Not dr.IsImageHashNull AndAlso dr.ImageHash.SequenceEqual(imageHashValue)))
                         If isImageKaiten IsNot Nothing Then
                             ' ImageType "3" or "4" gives Kaiten status. SetReserveImageConvert
                             ' turns that status into IsReparse.

@@ -137,7 +137,7 @@ Partial Public Class frmZaiFtSharedImport
     Private Function GetKanjoKamokuRow(kamokuNaibuID As Integer) As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow
         ' Returns Nothing when no account has this internal ID.
         Return Me.uclShiwakeInput.KamokuData.M_ZaiKanjoKamoku _
-                                 .Where(Function(r) r.NaibuID = kamokuNaibuID).FirstOrDefault
+                                 .Where(Function(r) r.KamokuNaibuID = kamokuNaibuID).FirstOrDefault
     End Function
 
     ''' <summary>

@@ -260,6 +260,29 @@ Public Class ZaiFwFintechUILogic
     End Function
 
     ''' <summary>
+    ''' 解析結果の復元データを取得(written for this build: the receipt import asks the service for the
+    ''' results of analyses whose answer did not reach this client, keyed by the image's hash text as the
+    ''' screen keys its results; a refusal or an empty answer gives none)
+    ''' </summary>
+    Public Function GetApicateRecoveryData(userContext As UserContextData, scheduledSource As Integer?) As Dictionary(Of String, ZaiFwFintechAnalysisResultModel)
+        Me.GetFintechInfoData(userContext)
+        Me.GethirobaData(userContext)
+        Dim model As New Dictionary(Of String, Object) From {
+            {"GroupID", fintechInfoData.FintechGroupID}, {"UserID", hirobaData.HirobaUserID}, {"ScheduledSource", scheduledSource}}
+        Dim result As ApicateRecoveryResultModel = Me.PostRequest(Of ApicateRecoveryResultModel)(GetAPI() + "imageanalysisv2/getrecoverydata", model)
+        If result Is Nothing OrElse result.ReturnCode <> "00" OrElse result.Results Is Nothing Then
+            Return New Dictionary(Of String, ZaiFwFintechAnalysisResultModel)
+        End If
+        Return result.Results
+    End Function
+
+    Private Class ApicateRecoveryResultModel
+        Public Property ReturnCode As String
+        Public Property ReturnMessage As String
+        Public Property Results As Dictionary(Of String, ZaiFwFintechAnalysisResultModel)
+    End Class
+
+    ''' <summary>
     ''' 画像追加（ファイルコミット）
     ''' </summary>
     ''' <param name="imageFileName"></param>
