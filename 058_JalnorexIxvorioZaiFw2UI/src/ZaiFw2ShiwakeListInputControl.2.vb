@@ -839,7 +839,9 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
         Try
             'シート上に表示されている行数が0件の場合には、次のオブジェクトにフォーカスを移す
             If CType(dgdShiwakeDenpyo, MultiRowSheet).MaxMRows = 0 Then
-                Me.ParentForm.SelectNextControl(Me.ParentForm.ActiveControl, True, True, True, True)
+                ' The next control after this one (the form's active control while it is entered; Mono
+                ' updates that only after Enter, and the control after the old one is this one again).
+                Me.ParentForm.SelectNextControl(Me, True, True, True, True)
                 ' Function keys are cleared, since there is no cell to act on.
                 Me.SetFunction("none")
 

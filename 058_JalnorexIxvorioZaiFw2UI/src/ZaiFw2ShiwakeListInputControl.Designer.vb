@@ -35,6 +35,7 @@ Partial Class ZaiFw2ShiwakeListInputControl
         Me.dgdShiwakeDenpyo.ColumnHeaders.Highlight = False
         Me.dgdShiwakeDenpyo.CustomToolTipInfo = SheetToolTipDataCollection1
         Me.dgdShiwakeDenpyo.Data = CType(resources.GetObject("dgdShiwakeDenpyo.Data"), GrapeCity.Win.ElTabelle.TemplateData)
+        Me.SetShiwakeDenpyoTemplate()
         Me.dgdShiwakeDenpyo.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dgdShiwakeDenpyo.EditType = GrapeCity.Win.ElTabelle.EditType.DynamicEdit
         Me.dgdShiwakeDenpyo.EvenBackColor = System.Drawing.Color.LightCyan

@@ -12,6 +12,11 @@
 //   check digit); the stand-in holds no registry, so a well-formed number is answered "not found".
 // - every paid service (receipt analysis/OCR, image storage, bank data, bank files, shared import, accounting link):
 //   refused, as no group has a contract here; the licence query of the accounting link lists no group.
+// - "test/contract", "test/storage", "test/reset": a test's own call (no start or setting makes it) gives an account
+//   a group with the contracts it names, or puts accounting records in the smart-service storage of that group, for
+//   the test's run. With such a contract the paid services the receipt, bank-file and shared imports use do their
+//   work in plain form (Work.cs): a receipt image's text is read for its date, amount and payee, a bank statement
+//   CSV and a shared-import CSV are read line by line.
 using System;
 using System.Collections.Generic;
 using System.IO;
@@ -27,6 +32,7 @@ namespace FintechApiStandIn
     {
         const string ApiRoot = "api/fintechapi/";
         readonly Dictionary<string, string> accounts;
+        readonly Work work = new Work();
 
         public Api(Dictionary<string, string> accounts)
         {
@@ -42,7 +48,9 @@ namespace FintechApiStandIn
                 byte[] body;
                 using (var ms = new MemoryStream()) { req.InputStream.CopyTo(ms); body = ms.ToArray(); }
                 Console.WriteLine(req.HttpMethod + " /" + path);
-                if (path.StartsWith(ApiRoot, StringComparison.OrdinalIgnoreCase))
+                if (path.StartsWith("test/", StringComparison.OrdinalIgnoreCase))
+                    Json(context, work.Control(path.Substring(5).ToLowerInvariant(), body));
+                else if (path.StartsWith(ApiRoot, StringComparison.OrdinalIgnoreCase))
                     HandleApi(context, path.Substring(ApiRoot.Length).ToLowerInvariant(), body);
                 else if (path.Length == 0)
                     Html(context, "Fintech service stand-in", "This local server stands in for the fintech web service.");
@@ -85,9 +93,11 @@ namespace FintechApiStandIn
                         var r = accounts.ContainsKey(user)
                             ? Result("00", "Fintechの契約がありません。")
                             : Result("99", "ユーザーID " + user + " は登録されていません。");
-                        r["FintechGroupID"] = "";
-                        r["BankContract"] = false;
-                        r["ReceiptContract"] = false;
+                        var contract = accounts.ContainsKey(user) ? work.ContractOf(user) : null;
+                        if (contract != null) r["ReturnMessage"] = "";
+                        r["FintechGroupID"] = contract?.Group ?? "";
+                        r["BankContract"] = contract?.Bank ?? false;
+                        r["ReceiptContract"] = contract?.Receipt ?? false;
                         Json(context, r);
                         return;
                     }
@@ -126,7 +136,7 @@ namespace FintechApiStandIn
                 case "accounting/getdataselectinfo":
                     {
                         var r = Result("00", "スマート会計連携の契約がありません。");
-                        r["SelectGroups"] = new JsonArray();
+                        r["SelectGroups"] = work.SelectGroups((string)input?["JalnorexID"] ?? "", (string)input?["ServiceType"] ?? "");
                         Json(context, r);
                         return;
                     }
@@ -134,6 +144,9 @@ namespace FintechApiStandIn
 
             if (!IsPaidService(op)) { Status(context, 404); return; }
             string group = (string)(input?["GroupID"] ?? input?["CorpGroupID"]) ?? q["groupID"] ?? "";
+            string account = (string)(input?["UserID"] ?? input?["JalnorexID"]) ?? q["userID"] ?? "";
+            JsonObject done = work.Serve(op, group, account, input);
+            if (done != null) { Json(context, done); return; }
             var refused = Result("99", group.Length == 0
                 ? "Fintechの契約がありません。"
                 : "グループ " + group + " にはこのサービスの契約がありません。");

@@ -389,7 +389,16 @@ Namespace GrapeCity.Win.ElTabelle
             If cur Is Nothing Then Return
             If cur.RowIndex = m_LastRow AndAlso cur.ColumnIndex = m_LastColumn Then Return
             Dim oldRow As Integer = m_LastRow, oldColumn As Integer = m_LastColumn
-            If oldRow >= 0 AndAlso Not OnGridLeaveCell(oldRow, oldColumn, cur.RowIndex, cur.ColumnIndex) Then
+            ' while the grid tells that a cell is left, its active cell is still the one left (as the grid's own
+            ' LeaveCell handlers read it)
+            m_Leaving = oldRow >= 0
+            Dim left As Boolean
+            Try
+                left = oldRow < 0 OrElse OnGridLeaveCell(oldRow, oldColumn, cur.RowIndex, cur.ColumnIndex)
+            Finally
+                m_Leaving = False
+            End Try
+            If Not left Then
                 ' the caller cancelled leaving the cell: go back (after this event has finished)
                 Me.BeginInvoke(New Action(Sub() MoveTo(oldRow, oldColumn)))
                 Return
@@ -506,14 +515,18 @@ Namespace GrapeCity.Win.ElTabelle
             m_LastRow = row : m_LastColumn = column
         End Sub
 
+        Private m_Leaving As Boolean
+
         Protected ReadOnly Property CurrentRow As Integer
             Get
+                If m_Leaving Then Return m_LastRow
                 Return If(View.CurrentCell Is Nothing, Math.Max(0, m_LastRow), View.CurrentCell.RowIndex)
             End Get
         End Property
 
         Protected ReadOnly Property CurrentColumn As Integer
             Get
+                If m_Leaving Then Return m_LastColumn
                 Return If(View.CurrentCell Is Nothing, Math.Max(0, m_LastColumn), View.CurrentCell.ColumnIndex)
             End Get
         End Property
@@ -1787,19 +1800,39 @@ Namespace GrapeCity.Win.ElTabelle
                     view = ds.Tables(0).DefaultView
                 End If
             End If
+            ' a bound grid follows its rows: added, removed or reordered records fill it again (a changed value
+            ' stays in its cell, as the sheet writes its cells back to the rows itself)
+            If view IsNot m_BoundView Then
+                If m_BoundView IsNot Nothing Then RemoveHandler m_BoundView.ListChanged, AddressOf BoundView_ListChanged
+                m_BoundView = view
+                If view IsNot Nothing Then AddHandler view.ListChanged, AddressOf BoundView_ListChanged
+            End If
             If view Is Nothing Then Return
             ClearCells()
             m_MaxMRows = view.Count
             For i As Integer = 0 To view.Count - 1
-                For Each col As System.Data.DataColumn In view.Table.Columns
-                    Dim v As Object = view(i)(col.ColumnName)
-                    ' the cell whose DataField names the column, else the cell of that name
-                    Dim p As Point = m_Template.Cells.GetDataFieldIndex(col.ColumnName)
-                    Dim cell As MCell = If(p.X >= 0, Item(i, p.X, p.Y), Item(i, col.ColumnName))
-                    cell.Value = If(IsDBNull(v), Nothing, v)
-                Next
+                FillRecord(view, i)
             Next
             ApplyLayout()
+        End Sub
+
+        Private m_BoundView As System.Data.DataView
+
+        Private Sub FillRecord(ByVal view As System.Data.DataView, ByVal i As Integer)
+            For Each col As System.Data.DataColumn In view.Table.Columns
+                Dim v As Object = view(i)(col.ColumnName)
+                ' the cell whose DataField names the column, else the cell of that name
+                Dim p As Point = m_Template.Cells.GetDataFieldIndex(col.ColumnName)
+                Dim cell As MCell = If(p.X >= 0, Item(i, p.X, p.Y), Item(i, col.ColumnName))
+                cell.Value = If(IsDBNull(v), Nothing, v)
+            Next
+        End Sub
+
+        Private Sub BoundView_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+            If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded OrElse e.ListChangedType = System.ComponentModel.ListChangedType.ItemDeleted OrElse
+                   e.ListChangedType = System.ComponentModel.ListChangedType.ItemMoved OrElse e.ListChangedType = System.ComponentModel.ListChangedType.Reset Then
+                FillFromSource()
+            End If
         End Sub
 
         Protected Overrides Sub OnGridCellClick(row As Integer, column As Integer, doubleClick As Boolean)

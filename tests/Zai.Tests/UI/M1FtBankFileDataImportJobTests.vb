@@ -1,0 +1,84 @@
+Imports System.IO
+Imports GrapeCity.Win.ElTabelle
+Imports Jalnorex.Ixvorio.Framework.UI
+Imports Jalnorex.Ixvorio.Zai.Fw.Data
+Imports Jalnorex.Ixvorio.Zai.Fw.UI
+Imports Jalnorex.Ixvorio.Zai.Ft.UI.ServiceGateway
+
+''' <summary>
+''' The bank-file import (mnuFtBankFileDataImport, 068 frmZaiFtBankFileDataImport), behind the fintech bank contract:
+''' opened as the menu opens it once its check has passed, while the seeded online account holds a bank contract for
+''' the test (the screen asks the service again in its Load). A statement CSV made for the test is chosen in the file
+''' dialog; the account dialog gets 普通預金 (picked from its guide) for the file's account and 現金 as the cash account;
+''' the two lines are listed with the account on the side of their direction and the counter account of the mapping
+''' rule saved for the account (a deposit of 振込 to 売上高, a withdrawal of デンキ to 支払手数料), and F10 saves them. The
+''' rules, the vouchers and the cash account setting are taken away at the end.
+''' </summary>
+<Collection("Database")>
+Public Class M1FtBankFileDataImportJobTests
+
+    <Fact>
+    Public Sub StatementLinesAreListedThroughTheRulesAndSaved()
+        Dim csv As String = Path.Combine(Path.GetTempPath(), "m1bank" & Guid.NewGuid().ToString("N") & ".csv")
+        File.WriteAllText(csv, "日付,摘要,出金,入金,残高" & vbCrLf & "2026/04/10,振込 カ）トリヒキ,,50000,50000" & vbCrLf & "2026/04/12,デンキダイ,12000,,38000" & vbCrLf)
+        Dim lastSerial As Integer = CInt(FtScreen.Sql("SELECT COALESCE(MAX(SerialNumber), 0) FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1"))
+        Dim listed As New List(Of String)()
+        Dim saved As List(Of String) = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If FtScreen.IsFileDialog(f) Then Return listed.Count = 0 AndAlso FtScreen.OpenFile(f, csv)
+                                    If f.Name <> "frmZaiFtMappingBankFileAccountInput" Then Return False
+                                    Dim sheet As MultiRowSheet = FtScreen.Find(Of MultiRowSheet)(f, "dgdAccountMapping")
+                                    sheet.Focus()
+                                    sheet.ActivePosition = New MPosition(0, 1, 0)
+                                    Application.DoEvents()
+                                    FtScreen.PickFromGuide("131")
+                                    f.Controls.Find("uclGenkinKamokuHojo", True).Single().Controls.Find("txtKamokuCode", True).Last().Text = "111"
+                                    BMenuJob.Press(f, 10)
+                                    Return True
+                                End Function)
+        FintechStandIn.WithContract(False, True, False,
+            Sub()
+                Try
+                    job.Run("mnuFtBankFileDataImport",
+                            Sub(screen)
+                                Dim grid As MultiRowSheet = FtScreen.Find(Of MultiRowSheet)(screen, "dgdShiwakeDenpyo")
+                                For m As Integer = 0 To grid.MaxMRows - 1
+                                    listed.Add(String.Join(" ", {"DenpyoMonth", "DenpyoDay", "KariKamokuName", "KashiKamokuName", "Kingaku", "Tekiyo"}.Select(Function(k) grid(m, k).Text)))
+                                Next
+                                BMenuJob.Press(screen, 10)
+                            End Sub,
+                            started:=Sub() SaveRules(),
+                            behindCheck:=True)
+                    saved = FtScreen.Rows("SELECT DenpyoDate, KariKamokuNaibuID, KashiKamokuNaibuID, Kingaku FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber > @p0 ORDER BY SerialNumber", lastSerial)
+                Finally
+                    FtScreen.Sql("DELETE FROM M_ZaiShiwakeDenpyoExtension WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber > @p0", lastSerial)
+                    FtScreen.Sql("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber > @p0", lastSerial)
+                    FtScreen.Sql("DELETE FROM M_ZaiFintechMappingBankFile WHERE JimushoID = '0001' AND NaibuID = 1")
+                    FtScreen.Sql("UPDATE M_ZaiFintechInfo SET BankFileGenkinKamokuNaibuID = NULL, BankFileGenkinHojoNaibuID = NULL, BankFileAiteKamoku = '' WHERE JimushoID = '0001' AND NaibuID = 1")
+                    File.Delete(csv)
+                End Try
+            End Sub)
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal({"4 10 普通預金 売上高 50,000 振込 カ）トリヒキ", "4 12 支払手数料 普通預金 12,000 デンキダイ"}, listed)
+        ' saved net of tax, each with its 10% tax line, as the client keeps its books
+        Assert.Equal({"04/10/2026 00:00:00|2|5|45455", "04/12/2026 00:00:00|7|2|10909"}, saved.Where(Function(v) v.Split("|"c)(1) <> "10" AndAlso v.Split("|"c)(2) <> "10" AndAlso v.Split("|"c)(2) <> "11"))
+        Assert.Equal({"4545", "1091"}, saved.Select(Function(v) v.Split("|"c)(3)).Where(Function(a) a = "4545" OrElse a = "1091"))
+    End Sub
+
+    ''' <summary>The rules a user saves on the mapping screens for 普通預金: deposits of 振込 to 売上高, withdrawals of デンキ to 支払手数料.</summary>
+    Private Shared Sub SaveRules()
+        Dim context = FtScreen.Context()
+        Dim data As ZaiFintechMappingBankFileData = New ZaiFtFintechBusinessLogicGW().GetBankFileDataImportData(context).FintechMappingBankFileData
+        For Each rule In {New With {.InOut = "1", .Summary = "振込", .Kamoku = 5}, New With {.InOut = "2", .Summary = "デンキ", .Kamoku = 7}}
+            Dim row = data.M_ZaiFintechMappingBankFile.NewM_ZaiFintechMappingBankFileRow()
+            row.JimushoID = "0001" : row.NaibuID = 1 : row.Renban = 1 : row.DataType = "0"
+            row.AccountKamokuNaibuID = 2 : row.AccountHojoNaibuID = 0
+            row.InOutKbn = rule.InOut : row.Summary = rule.Summary : row.SummaryConditions = "1"
+            row.KamokuNaibuID = rule.Kamoku : row.TekiyoConditions = "0" : row.RiyoStoreConditions = "0"
+            row.LastUpdateUserID = "zai01" : row.LastUpdateTime = Date.Now
+            data.M_ZaiFintechMappingBankFile.AddM_ZaiFintechMappingBankFileRow(row)
+        Next
+        Call New ZaiFtFintechBusinessLogicGW().SetMappingBankFileData(context, data)
+    End Sub
+
+End Class
