@@ -257,13 +257,13 @@ Partial Public Class frmZaiFtReceiptDataImport
 
                 chk = False
 
-                ' Rules are tried in Sort order and the first one that passes every check wins, so
-                ' a broader rule placed earlier hides later, narrower ones. If no rules exist, chk
-                ' stays False and the fallbacks below run.
+                ' The own rule's counter rules are tried by priority, its default row last, and the
+                ' first one that passes every check wins, so a broader rule placed earlier hides
+                ' later, narrower ones. If no rules exist, chk stays False and the fallbacks below run.
                 For Each m As ZaiSharedImportMappingData.M_ZaiSharedImportMappingRow In _
                     (From q In receiptImportData.FintechMappingReceiptData.M_ZaiSharedImportMapping _
-                     Where q.JiKamokuRenban = jiMap.JiKamokuRenban _
-                     Order By q.Sort)
+                     Where IsAiteRuleOf(q, jiMap) _
+                     Order By q.AiteRenban = 0, q.PreferenceOrder)
 
                     chk = False
 
@@ -334,10 +334,10 @@ Partial Public Class frmZaiFtReceiptDataImport
 
                         ' Fallback when no rule matched on text or amount: the first rule for this
                         ' own account with an account ID and a receipt category, in table order
-                        ' rather than by Sort. Its account is applied below even though its
+                        ' rather than by priority. Its account is applied below even though its
                         ' conditions did not match.
                         hitMapTmp = (From m In receiptImportData.FintechMappingReceiptData.M_ZaiSharedImportMapping
-                                     Where m.JiKamokuRenban = jiMap.JiKamokuRenban AndAlso
+                                     Where IsAiteRuleOf(m, jiMap) AndAlso
                                            m.KamokuNaibuID <> 0 AndAlso
                                            Not m.ReceiptYoso = String.Empty).FirstOrDefault
 

@@ -14,6 +14,8 @@ Imports Jalnorex.Ixvorio.Zai.Fw2.Data
 '   of document read, its name, date and amount, or why it was not read.
 ' - GetJiKamokuMappingRow: the own-account rule (KamokuType "0") of the mapping screens that the name,
 '   contents and amount of a line meet, by priority; the default rule (Renban 0) is read by the caller itself.
+' - IsAiteRuleOf: the counter-account rules of an own rule, which the counter rule search (.12.vb) reads; the
+'   counter-account screen saves them under the own rule's Renban (no screen writes JiKamokuRenban or Sort).
 Partial Public Class frmZaiFtReceiptDataImport
 
     ''' <summary>解析結果の表示(解析スレッドから呼ばれた時は画面スレッドで実行)</summary>
@@ -117,6 +119,11 @@ Partial Public Class frmZaiFtReceiptDataImport
                               instructData.ImageHashText, "", "", 0, 0, 0, "", "", 0, 0, 0, -1, -1, 0, instructData, isErr)
         AddRowToList(row)
     End Sub
+
+    ''' <summary>相手科目の行(相手科目の画面が自科目の連番で保存する KamokuType "1" の行)が自科目 jiMap のものか</summary>
+    Private Shared Function IsAiteRuleOf(ByVal m As ZaiSharedImportMappingData.M_ZaiSharedImportMappingRow, ByVal jiMap As ZaiSharedImportMappingData.M_ZaiSharedImportMappingRow) As Boolean
+        Return m.KamokuType = "1" AndAlso m.DataClass = jiMap.DataClass AndAlso m.Payment = jiMap.Payment AndAlso m.Renban = jiMap.Renban
+    End Function
 
     ''' <summary>自科目のマッピング(条件に合う優先順で最初のもの。既定行 Renban 0 は除く)</summary>
     Private Function GetJiKamokuMappingRow(ByVal tradeName As String, ByVal contents As String, ByVal remakeText As String, ByVal kingaku As Decimal,

@@ -1800,8 +1800,8 @@ Namespace GrapeCity.Win.ElTabelle
                     view = ds.Tables(0).DefaultView
                 End If
             End If
-            ' a bound grid follows its rows: added, removed or reordered records fill it again (a changed value
-            ' stays in its cell, as the sheet writes its cells back to the rows itself)
+            ' a bound grid follows its rows: added, removed or reordered records fill it again, a record changed in
+            ' code fills its own row (one the sheet is editing keeps its edit)
             If view IsNot m_BoundView Then
                 If m_BoundView IsNot Nothing Then RemoveHandler m_BoundView.ListChanged, AddressOf BoundView_ListChanged
                 m_BoundView = view
@@ -1832,6 +1832,8 @@ Namespace GrapeCity.Win.ElTabelle
             If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded OrElse e.ListChangedType = System.ComponentModel.ListChangedType.ItemDeleted OrElse
                    e.ListChangedType = System.ComponentModel.ListChangedType.ItemMoved OrElse e.ListChangedType = System.ComponentModel.ListChangedType.Reset Then
                 FillFromSource()
+            ElseIf e.ListChangedType = System.ComponentModel.ListChangedType.ItemChanged AndAlso Not EditState AndAlso e.NewIndex >= 0 AndAlso e.NewIndex < m_MaxMRows Then
+                FillRecord(m_BoundView, e.NewIndex)
             End If
         End Sub
 

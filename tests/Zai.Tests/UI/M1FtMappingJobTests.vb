@@ -1,0 +1,48 @@
+Imports GrapeCity.Win.ElTabelle
+
+''' <summary>
+''' The own-account mapping jobs of the fintech and shared-import menus (068 frmZaiFtSharedMappingJiKamoku, opened by
+''' each job's &lt;MenuID&gt;_Click with the service and data class it hands over), behind the VerR06 licence and, for the
+''' receipt ones, the receipt contract: opened as the menu opens them once the check has passed. 現金 (111) is typed
+''' into the default row, F10 checks and saves it and closes the screen; the row is stored for the job's service and
+''' data class, and the job opened again shows it. The stored rows are taken away at the end.
+''' </summary>
+<Collection("Database")>
+Public Class M1FtMappingJobTests
+
+    <Theory>
+    <InlineData("mnuFtMappingReceiptInput", "F01", "001")>
+    <InlineData("mnuFtMappingReceiptInput2", "F01", "003")>
+    <InlineData("mnuFtMappingReceiptInput3", "F01", "004")>
+    <InlineData("mnuFtMappingReceiptInput4", "F01", "005")>
+    <InlineData("mnuFtMappingReceiptInput5", "F01", "006")>
+    <InlineData("mnuFtSmartStorageMapping1", "001", "001")>
+    <InlineData("mnuFtSmartStorageMapping3", "001", "003")>
+    <InlineData("mnuFtSmartStorageMapping4", "001", "004")>
+    <InlineData("mnuFtSmartStorageMapping5", "001", "005")>
+    <InlineData("mnuFtSmartSeikyuMapping1", "002", "100")>
+    <InlineData("mnuFtSmartSeikyuMapping2", "002", "101")>
+    <InlineData("mnuFtBillOneFileMapping", "B01", "003")>
+    Public Sub TheAccountTypedIntoTheDefaultRowIsSavedAndShownAgain(menuID As String, serviceType As String, dataClass As String)
+        Dim stored As List(Of String) = Nothing
+        Dim shownAgain As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            job.Run(menuID,
+                    Sub(screen)
+                        FtScreen.TypeCell(FtScreen.Find(Of MultiRowSheet)(screen, "dgdMapping"), 0, "KamokuCode", "111")
+                        BMenuJob.Press(screen, 10)
+                        stored = FtScreen.Rows("SELECT KamokuType, DataClass, Renban, KamokuNaibuID FROM M_ZaiSharedImportMapping WHERE JimushoID = '0001' AND NaibuID = 1 AND ServiceType = @p0", serviceType)
+                        Dim again As Form = job.OpenBehindCheck(menuID)
+                        shownAgain = FtScreen.Find(Of MultiRowSheet)(again, "dgdMapping")(0, "KamokuName").Text
+                    End Sub,
+                    behindCheck:=True)
+        Finally
+            FtScreen.Sql("DELETE FROM M_ZaiSharedImportMapping WHERE JimushoID = '0001' AND NaibuID = 1 AND ServiceType = @p0", serviceType)
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal({"0|" & dataClass & "|0|1"}, stored)
+        Assert.Equal("現金", shownAgain)
+    End Sub
+
+End Class
