@@ -92,6 +92,13 @@ Partial Public Class frmZaiKsCSVKessanshoMappingInput
 
     End Function
 
+    ''' <summary>
+    ''' 電子申告の勘定科目（e-Tax勘定科目）データが無いか（SetKessanshoData はこのとき計算書情報シートを更新しない）
+    ''' </summary>
+    Private Function CheckDenshi() As Boolean
+        Return resultData.eTaxKanjoKamokuData.M_ZaiEtaxKanjoKamoku.Count = 0
+    End Function
+
     Private Function GetETaxData(industry As String, category As String, code As String) As ZaiEtaxKanjoKamokuData.M_ZaiEtaxKanjoKamokuRow
         Return resultData.eTaxKanjoKamokuData.M_ZaiEtaxKanjoKamoku.FirstOrDefault(Function(x) x.Industry = industry _
                                                                                      AndAlso x.Category = category _

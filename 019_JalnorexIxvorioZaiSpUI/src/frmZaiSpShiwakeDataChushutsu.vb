@@ -1015,6 +1015,75 @@ Public Class frmZaiSpShiwakeDataChushutsu
     End Function
 
     ''' <summary>
+    ''' CSV出力内容にヘッダーの次から仕訳明細を出力する
+    ''' </summary>
+    ''' <param name="shiwakeKekkaData">出力する伝票明細データ</param>
+    ''' <param name="meisaiInfo">SetHedderが作ったヘッダー（列1以降はMe.komokuIDの抽出項目の順）</param>
+    ''' <returns>仕訳1件を1行とした出力内容</returns>
+    ''' <remarks>各抽出項目には仕訳の同じ意味の列を出す（仕訳日記帳のCSV出力と仕訳データ取込の項目名に揃える）。対応する列の無い項目は空。</remarks>
+    Private Function SetMeisaiInfo(ByVal shiwakeKekkaData As CZaiShiwakeSearchKekkaInfoData, ByVal meisaiInfo As DataTable) As DataTable
+        For Each shiwake As CZaiShiwakeSearchKekkaInfoData.C_ZaiShiwakeSearchKekkaInfoRow In shiwakeKekkaData.C_ZaiShiwakeSearchKekkaInfo.Rows
+            Dim row As DataRow = meisaiInfo.NewRow()
+            row(DeleteFlgColumn) = If(NullReplace.NBool(shiwake("DeleteKbn")), "D", BlankRowContent)
+            For i As Integer = 0 To Me.komokuID.Count - 1
+                row(i + 1) = Me.GetMeisaiValue(CInt(Me.komokuID(i)), shiwake)
+            Next
+            meisaiInfo.Rows.Add(row)
+        Next
+        Return meisaiInfo
+    End Function
+
+    ''' <summary>
+    ''' 抽出項目IDの項目に出す仕訳の値（M_ZaiShiwakeDataExportKomokuの項目名と同じ意味の列）
+    ''' </summary>
+    Private Function GetMeisaiValue(ByVal exportKomokuID As Integer, ByVal shiwake As DataRow) As String
+        ' 免税事業者の仕訳は、入力・税率・課税・請求区分を出さない（仕訳日記帳のCSV出力と同じ）
+        Dim zei As Func(Of String, String) = Function(column) If(NullReplace.NBool(shiwake("IsMenzei")), BlankRowContent, NullReplace.NStr(shiwake(column)))
+        Dim ari As Func(Of String, String) = Function(column) If(NullReplace.NBool(shiwake(column)), NaibuTorihikiKbnAri, NaibuTorihikiKbnIgai).ToString()
+        Select Case exportKomokuID
+            Case 1 : Return NullReplace.NStr(shiwake("SerialNumber"))                        '一連番号
+            Case 2                                                                              '伝票番号（0は番号なし）
+                Return If(NullReplace.NInt(shiwake("DenpyoNumber")) = BlankRowValue, BlankRowContent, NullReplace.NStr(shiwake("DenpyoNumber")))
+            Case 3 : Return ari("NaibuTorihikiKbn")                                             '内部取引区分
+            Case 4 : Return NullReplace.NStr(shiwake("InputStyleKbn"))                          '入力形式区分
+            Case 5 : Return NullReplace.NStr(shiwake("Tekiyo"))                                 '摘要
+            Case 6 : Return NullReplace.NStr(shiwake("KakuninMarkName"))                        '確認マーク
+            Case 7 : Return NullReplace.NStr(shiwake("TokureiName"))                            '帳簿のみ保存の特例
+            Case 8 : Return ari("IsZeigakuOverWrite")                                           '税額上書区分
+            Case 9 : Return ari("IsZeigakuDenpyoOmit")                                          '税抜仕訳省略区分
+            Case 10 : Return CDate(shiwake("DenpyoDate")).ToString("yyyy/MM/dd")                '西暦年月日
+            Case 13 : Return CDate(shiwake("DenpyoDate")).ToString("yyyyMMdd")                  '年月日
+            Case 14 : Return NullReplace.NStr(shiwake("KessanKbn"))                             '決算
+            Case 30 : Return NullReplace.NStr(shiwake("KariKamokuCode"))                        '借方勘定科目コード
+            Case 31 : Return NullReplace.NStr(shiwake("KashiKamokuCode"))                       '貸方勘定科目コード
+            Case 32 : Return NullReplace.NStr(shiwake("KariHyojiName"))                         '借方勘定科目名称
+            Case 33 : Return NullReplace.NStr(shiwake("KashiHyojiName"))                        '貸方勘定科目名称
+            Case 34 : Return NullReplace.NStr(shiwake("KariBumonCode")).Trim()                  '借方部門コード
+            Case 35 : Return NullReplace.NStr(shiwake("KashiBumonCode")).Trim()                 '貸方部門コード
+            Case 36 : Return NullReplace.NStr(shiwake("KariBumonName"))                         '借方部門名称
+            Case 37 : Return NullReplace.NStr(shiwake("KashiBumonName"))                        '貸方部門名称
+            Case 38 : Return zei("KariInputKbn")                                                '借方入力区分
+            Case 39 : Return zei("KashiInputKbn")                                               '貸方入力区分
+            Case 40 : Return zei("KariZeiritsuKbn")                                             '借方税率区分
+            Case 41 : Return zei("KashiZeiritsuKbn")                                            '貸方税率区分
+            Case 42 : Return zei("KariKazeiKbn")                                                '借方課税区分
+            Case 43 : Return zei("KashiKazeiKbn")                                               '貸方課税区分
+            Case 44 : Return zei("KariSeikyuKbnCode")                                           '借方請求区分
+            Case 45 : Return NullReplace.NStr(shiwake("KariHojoCode"))                          '借方補助コード
+            Case 46 : Return NullReplace.NStr(shiwake("KashiHojoCode"))                         '貸方補助コード
+            Case 47 : Return NullReplace.NDec(shiwake("Kingaku")).ToString("0")                 '金額
+            Case 48 : Return NullReplace.NStr(shiwake("KariHojoHyojiName"))                     '借方補助名称
+            Case 49 : Return NullReplace.NStr(shiwake("KashiHojoHyojiName"))                    '貸方補助名称
+            Case 50 : Return zei("KashiSeikyuKbnCode")                                          '貸方請求区分
+            Case 51 : Return NullReplace.NDec(shiwake("KariKariUkeShohizei")).ToString("0")     '借方仮受消費税
+            Case 52 : Return NullReplace.NDec(shiwake("KariKariBaraiShohizei")).ToString("0")   '借方仮払消費税
+            Case 53 : Return NullReplace.NDec(shiwake("KashiKariUkeShohizei")).ToString("0")    '貸方仮受消費税
+            Case 54 : Return NullReplace.NDec(shiwake("KashiKariBaraiShohizei")).ToString("0")  '貸方仮払消費税
+            Case Else : Return BlankRowContent
+        End Select
+    End Function
+
+    ''' <summary>
     ''' データのソート処理
     ''' </summary>
     ''' <param name="shiwakeKekkaData">ソート対象の伝票明細データ</param>

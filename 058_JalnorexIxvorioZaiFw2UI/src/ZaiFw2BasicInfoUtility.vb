@@ -19,6 +19,15 @@ Public Class ZaiFw2BasicInfoUtility
     Private Const GyohuKubunKensetsu As String = "2"
     '業種区分定数（運送業）
     Private Const GyohuKubunUnso As String = "3"
+    ' The next four codes are read by no code but GetGyoshu (060 asks for their members): codes of their own.
+    '業種区分定数（出版）
+    Private Const GyohuKubunShuppan As String = "4"
+    '業種区分定数（社宅・住宅）
+    Private Const GyohuKubunShahakuJuki As String = "5"
+    '業種区分定数（共通賄建家）
+    Private Const GyohuKubunKyotsuShokudoShingi As String = "6"
+    '業種区分定数（共通賄建家雇人）
+    Private Const GyohuKubunKyotsuShokudoKoyoShingi As String = "7"
 #End Region
 
 #Region "業種関係"
@@ -33,6 +42,14 @@ Public Class ZaiFw2BasicInfoUtility
         KensetsuGyo = 2
         ''' <summary>運送業</summary>
         UnsoGyo = 3
+        ''' <summary>出版</summary>
+        Shuppan = 4
+        ''' <summary>社宅・住宅</summary>
+        ShahakuJuki = 5
+        ''' <summary>共通賄建家</summary>
+        KyotsuShokudoShingi = 6
+        ''' <summary>共通賄建家雇人</summary>
+        KyotsuShokudoKoyoShingi = 7
     End Enum
 
     ''' <summary>
@@ -63,6 +80,18 @@ Public Class ZaiFw2BasicInfoUtility
 
             Case GyohuKubunUnso.Equals(komonsakiBasicInfo.GyoshuKbn)
                 Return GyoshuType.UnsoGyo
+
+            Case GyohuKubunShuppan.Equals(komonsakiBasicInfo.GyoshuKbn)
+                Return GyoshuType.Shuppan
+
+            Case GyohuKubunShahakuJuki.Equals(komonsakiBasicInfo.GyoshuKbn)
+                Return GyoshuType.ShahakuJuki
+
+            Case GyohuKubunKyotsuShokudoShingi.Equals(komonsakiBasicInfo.GyoshuKbn)
+                Return GyoshuType.KyotsuShokudoShingi
+
+            Case GyohuKubunKyotsuShokudoKoyoShingi.Equals(komonsakiBasicInfo.GyoshuKbn)
+                Return GyoshuType.KyotsuShokudoKoyoShingi
 
             ' Any other code, including Nothing, throws rather than falling back to Ippan.
             Case Else

@@ -79,7 +79,15 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
             Print = Etc1
             Sel = Etc1
             Zasshi = Etc1
+            ''' <summary>出力指示の種類（PrintShijiShurui の値）: その他2</summary>
+            PrintShijiShurui = Etc2
             mSort = SortNo
+        End Enum
+
+        ''' <summary>帳票一覧の出力指示の種類（ColumnShurui.PrintShijiShurui の列の値）</summary>
+        Public Enum PrintShijiShurui
+            ''' <summary>レイアウト登録: 019 の履歴出力だけが読む値で、空の列が読む0とは別の値</summary>
+            LayoutRegister = 1
         End Enum
 
         ''' <summary>帳票一覧の列名（ColumnShurui の順）</summary>

@@ -26,9 +26,11 @@ Friend Class BMenuJob
         Me.answer = answer
     End Sub
 
-    ''' <summary>Presses the MenuID's button; the work gets the screen it opened (Nothing if none stayed open).</summary>
+    ''' <summary>Presses the MenuID's button; the work gets the screen it opened (behind a check, Nothing if none stayed open).</summary>
     ''' <param name="started">Runs once the menu has started, before the button is pressed.</param>
-    Public Sub Run(menuID As String, work As Action(Of Form), Optional started As Action = Nothing)
+    ''' <param name="behindCheck">The job is behind a licence check the seed doesn't grant: its screen is opened as the
+    ''' menu opens it once the check has passed (OpenBehindCheck) instead of by its own button.</param>
+    Public Sub Run(menuID As String, work As Action(Of Form), Optional started As Action = Nothing, Optional behindCheck As Boolean = False)
         Dim listener As New Recorder(Errors)
         UiThread.Run(Sub()
                          Dim onError As ThreadExceptionEventHandler = Sub(s, e) Errors.Add(e.Exception.ToString())
@@ -56,8 +58,11 @@ Friend Class BMenuJob
                                  Return
                              End If
                              If started IsNot Nothing Then started()
-                             Dim opened As Form = Open(menuID)
-                             If opened Is Nothing Then
+                             Dim opened As Form = If(behindCheck, OpenBehindCheck(menuID), Open(menuID))
+                             If opened Is Nothing AndAlso behindCheck Then
+                                 ' A job whose screen does its work in Load and closes (or only shows a dialog): the work reads what it left.
+                                 work(Nothing)
+                             ElseIf opened Is Nothing Then
                                  If Not Errors.Any(Function(x) x.StartsWith(menuID & " not offered")) Then Errors.Add(menuID & " opened no screen; messages: " & String.Join(" | ", Messages))
                              Else
                                  work(opened)
@@ -102,6 +107,20 @@ Friend Class BMenuJob
             Return Nothing
         End If
         button.PerformClick()
+        Application.DoEvents()
+        Dim opened As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) Not before.Contains(f) AndAlso Not f.IsDisposed AndAlso f.Visible)
+        If opened IsNot Nothing Then screens.Add(opened)
+        Return opened
+    End Function
+
+    ''' <summary>
+    ''' Opens the MenuID's screen the way the menu opens it once its check has passed: the menu's own ButtonClick with a
+    ''' button of that MenuID, which opens the FormID of its M_ZaiMenuControl row or calls its &lt;MenuID&gt;_Click handler
+    ''' (with the holder that handler builds). Returns the screen it opened (closed with the menu at the end), or Nothing.
+    ''' </summary>
+    Public Function OpenBehindCheck(menuID As String) As Form
+        Dim before As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
+        menu.ButtonClick(New ZaiFwMenuButton() With {.MenuID = menuID}, EventArgs.Empty)
         Application.DoEvents()
         Dim opened As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) Not before.Contains(f) AndAlso Not f.IsDisposed AndAlso f.Visible)
         If opened IsNot Nothing Then screens.Add(opened)
