@@ -19,9 +19,10 @@ Public Class ZaiSpCsvUtil
 	''' <returns>ファイルパスとして正しい場合、True</returns>
 	Public Shared Function IsValidFilePath(ByVal filePath As String) As Boolean
 		'OpenFileDialogで設定されるFileNameには、沢山のピリオドが使われるので
-		Dim invalidFileNameChars() As Char = New Char() {"/"c, "*"c, "?"c}
+		Dim invalidFileNameChars() As Char = New Char() {"/"c, "*"c, "?"c}.Where(Function(c) c <> System.IO.Path.DirectorySeparatorChar).ToArray()
 		' Besides the platform's invalid path characters, "/", "*" and "?" are rejected. "\"
-		' and ":" stay allowed, because a full path needs them.
+		' and ":" stay allowed, because a full path needs them, and so does "/" where it is the
+		' platform's directory separator.
 		Dim invalidPathChars() As Char = System.IO.Path.InvalidPathChars
 		'Checks for exception if input is nothing.
 		If filePath Is Nothing Then Return False

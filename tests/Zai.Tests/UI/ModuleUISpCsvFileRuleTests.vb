@@ -26,6 +26,8 @@ Public Class ModuleUISpCsvFileRuleTests
     <Fact>
     Public Sub ExportPathRefusesWildcardsAndABareExtension()
         Assert.True(ZaiSpCsvUtil.IsValidFilePath("C:\work\out.csv"))
+        ' the platform's own directory separator, as "\" is on Windows
+        Assert.True(ZaiSpCsvUtil.IsValidFilePath(IO.Path.Combine(IO.Path.GetTempPath(), "out.csv")))
         Assert.False(ZaiSpCsvUtil.IsValidFilePath("C:\work\out?.csv"))
         Assert.False(ZaiSpCsvUtil.IsValidFileName("/tmp/.csv"))
         Assert.True(ZaiSpCsvUtil.IsValidFileName("/tmp/out.csv"))
