@@ -555,7 +555,7 @@ Partial Public Class CZaiBumonYosanKanriOutputHeaderData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiBumonYosanKanriOutputHeaderRow(ByVal Tsukisu As Integer, ByVal BumonNaibuID As Integer, ByVal BumonCode As String, ByVal BumonName As String, ByVal ShoTitle As String, ByVal FromJigyoNendoGGG As String, ByVal FromJigyoNendoYY As Integer, ByVal FromJigyoNendoMM As Integer, ByVal FromJigyoNendoDD As Integer, ByVal ToJigyoNendoGGG As String, ByVal ToJigyoNendoYY As Integer, ByVal ToJigyoNendoMM As Integer, ByVal ToJigyoNendoDD As Integer, ByVal KessanDateGGG As String, ByVal KessanDateYY As String, ByVal KessanDateMM As String, ByVal Tanni As String, ByVal TogetsuEigyoNinzu As Decimal, ByVal RuikeiEigyoNinzu As String, ByVal TogetsuSeizoNinzu As Decimal, ByVal RuikeiSeizoNinzu As String) As C_ZaiBumonYosanKanriOutputHeaderRow
+        Public Overloads Function AddC_ZaiBumonYosanKanriOutputHeaderRow(ByVal Tsukisu As Integer, ByVal BumonNaibuID As Integer, ByVal BumonCode As String, ByVal BumonName As String, ByVal ShoTitle As String, ByVal FromJigyoNendoGGG As String, ByVal FromJigyoNendoYY As Integer, ByVal FromJigyoNendoMM As Integer, ByVal FromJigyoNendoDD As Integer, ByVal ToJigyoNendoGGG As String, ByVal ToJigyoNendoYY As Integer, ByVal ToJigyoNendoMM As Integer, ByVal ToJigyoNendoDD As Integer, ByVal KessanDateGGG As String, ByVal KessanDateYY As String, ByVal KessanDateMM As String, ByVal Tanni As String, ByVal TogetsuEigyoNinzu As Decimal, ByVal RuikeiEigyoNinzu As Decimal, ByVal TogetsuSeizoNinzu As Decimal, ByVal RuikeiSeizoNinzu As Decimal) As C_ZaiBumonYosanKanriOutputHeaderRow
             Dim rowC_ZaiBumonYosanKanriOutputHeaderRow As C_ZaiBumonYosanKanriOutputHeaderRow = CType(Me.NewRow,C_ZaiBumonYosanKanriOutputHeaderRow)
             Dim columnValuesArray() As Object = New Object() {Tsukisu, BumonNaibuID, BumonCode, BumonName, ShoTitle, FromJigyoNendoGGG, FromJigyoNendoYY, FromJigyoNendoMM, FromJigyoNendoDD, ToJigyoNendoGGG, ToJigyoNendoYY, ToJigyoNendoMM, ToJigyoNendoDD, KessanDateGGG, KessanDateYY, KessanDateMM, Tanni, TogetsuEigyoNinzu, RuikeiEigyoNinzu, TogetsuSeizoNinzu, RuikeiSeizoNinzu}
             rowC_ZaiBumonYosanKanriOutputHeaderRow.ItemArray = columnValuesArray
@@ -642,11 +642,11 @@ Partial Public Class CZaiBumonYosanKanriOutputHeaderData
             MyBase.Columns.Add(Me.columnTanni)
             Me.columnTogetsuEigyoNinzu = New Global.System.Data.DataColumn("TogetsuEigyoNinzu", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTogetsuEigyoNinzu)
-            Me.columnRuikeiEigyoNinzu = New Global.System.Data.DataColumn("RuikeiEigyoNinzu", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnRuikeiEigyoNinzu = New Global.System.Data.DataColumn("RuikeiEigyoNinzu", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRuikeiEigyoNinzu)
             Me.columnTogetsuSeizoNinzu = New Global.System.Data.DataColumn("TogetsuSeizoNinzu", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTogetsuSeizoNinzu)
-            Me.columnRuikeiSeizoNinzu = New Global.System.Data.DataColumn("RuikeiSeizoNinzu", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnRuikeiSeizoNinzu = New Global.System.Data.DataColumn("RuikeiSeizoNinzu", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRuikeiSeizoNinzu)
         End Sub
         
@@ -1231,10 +1231,10 @@ Partial Public Class CZaiBumonYosanKanriOutputHeaderData
             End Set
         End Property
         
-        Public Property RuikeiEigyoNinzu() As String
+        Public Property RuikeiEigyoNinzu() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiBumonYosanKanriOutputHeader.RuikeiEigyoNinzuColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBumonYosanKanriOutputHeader.RuikeiEigyoNinzuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBumonYosanKanriOutputHeader' にある列 'RuikeiEigyoNinzu' の値は DBNull です。", e)
                 End Try
@@ -1279,10 +1279,10 @@ Partial Public Class CZaiBumonYosanKanriOutputHeaderData
             End Set
         End Property
         
-        Public Property RuikeiSeizoNinzu() As String
+        Public Property RuikeiSeizoNinzu() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiBumonYosanKanriOutputHeader.RuikeiSeizoNinzuColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiBumonYosanKanriOutputHeader.RuikeiSeizoNinzuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBumonYosanKanriOutputHeader' にある列 'RuikeiSeizoNinzu' の値は DBNull です。", e)
                 End Try

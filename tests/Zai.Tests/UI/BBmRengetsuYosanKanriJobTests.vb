@@ -1,0 +1,58 @@
+Imports Jalnorex.Ixvorio.Zai.Fw.UI
+
+''' <summary>
+''' Two department outputs of 060 on the department page (offered with the client's department management on, its
+''' user's own setting): the monthly table (mnuBmRengetsuOutput, frmZaiBmRengetsuOutput, report
+''' ZaiBmRengetsuOutputEditControl) and the budget control table (mnuBmYosanKanriOutput, frmZaiBmYosanKanriOutput, report
+''' ZaiBmYosanKanriOutputEditControl). April of the current year printed (PDF) shows the test's department with its
+''' April voucher (支払手数料 to 現金). The test writes what the user sets up first: the department, and a line of the
+''' income statement (report 1, section 3) holding 支払手数料, as the report order (M_ZaiChohyoOrder with its account,
+''' M_ZaiChohyoInyoKamoku) and its view V_ZaiChohyoOrderEx (a table in this database) hold it; all is removed at the end.
+''' </summary>
+<Collection("Database")>
+Public Class BBmRengetsuYosanKanriJobTests
+
+    Private Const BumonNaibuID As Integer = 99601
+    Private Const SerialNumber As Integer = 99601
+    Private Const Renban As Integer = 9960
+
+    <Theory>
+    <InlineData("mnuBmRengetsuOutput", "ZaiBmRengetsuOutputEditControl")>
+    <InlineData("mnuBmYosanKanriOutput", "ZaiBmYosanKanriOutputEditControl")>
+    Public Sub PrintsTheDepartmentsVoucherOfTheMonth(menuID As String, report As String)
+        Dim job As New BMenuJob(Function(f) False)
+        Dim reports As String() = Nothing
+        ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}},
+            Sub()
+                Try
+                    Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, @p0, 'B60', N'B60部門', '', '0', '0', '0', '0', 1)", BumonNaibuID)
+                    Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 7, @p2, 6060, 1, 6060, 6060)",
+                            SerialNumber, New Date(2026, 4, 20), BumonNaibuID)
+                    Db.Exec("INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, ZeroOutputKbn, KingakuOutputKbn) VALUES ('0001', 1, 1, 3, @p0, '0', 'P', '0', '0', '0', '0', 1)", Renban)
+                    Db.Exec("INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, InyoKamokuKbn, InyoKamokuNaibuID) VALUES ('0001', 1, 1, 3, @p0, '0', 7)", Renban)
+                    Db.Exec("INSERT INTO V_ZaiChohyoOrderEx (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, ZeroOutputKbn, GyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KingakuOutputKbn, " &
+                            "KamokuShiyoKbn, KamokuCode, KamokuCodeChar, KamokuName, KamokuHyojiName, KamokuYosoKbn, KamokuKariKashiKbn, KamokuBSPLKbn) " &
+                            "SELECT JimushoID, NaibuID, 1, 3, @p0, '0', 'P', '0', '0', '0', '0', '0', '0', KamokuNaibuID, 1, ShiyoKbn, KamokuCode, KamokuCodeChar, KamokuName, HyojiName, YosoKbn, KariKashiKbn, BSPLKbn " &
+                            "FROM M_ZaiKanjoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 7", Renban)
+                    reports = Printed.Reports(report, Sub() job.Run(menuID, Sub(screen)
+                                                                               DirectCast(screen.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                                                               DirectCast(screen.Controls.Find("uclToOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                                                               DirectCast(screen.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                                                               BMenuJob.Press(screen, 9)
+                                                                           End Sub))
+                Finally
+                    For Each table As String In {"M_ZaiChohyoOrder WHERE Renban", "M_ZaiChohyoInyoKamoku WHERE GyoRenban", "V_ZaiChohyoOrderEx WHERE GyoRenban"}
+                        Db.Exec("DELETE FROM " & table & " = @p0 AND JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 1", Renban)
+                    Next
+                    Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber)
+                    Db.Exec("DELETE FROM M_ZaiBumonKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID)
+                    Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID)
+                End Try
+            End Sub)
+        Assert.Empty(job.Errors)
+        Dim text As String = Assert.Single(reports)
+        Assert.Contains("B60部門", text)
+        Assert.Contains("6,060", text)
+    End Sub
+
+End Class
