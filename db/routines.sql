@@ -2598,7 +2598,8 @@ RETURN (
 )
 GO
 
--- UF_ZaiPjGetDaichoData: the project ledger lines of the months @FromOutputMonth-@ToOutputMonth of the year @KiKbn, in the
+-- UF_ZaiPjGetDaichoData: the project ledger lines of the months @FromOutputMonth-@ToOutputMonth of the year @KiKbn (the months
+-- as 062 frmZaiPjDaichoOutput passes its month editors' values: the calendar month, 13 the settlement), in the
 -- columns of C_ZaiDaichoMeisai, for each project (department with KyotsuhiBumon 5, its code within
 -- @FromProjectCode-@ToProjectCode, '' leaving a side open). MeisaiKind 1: each side of a live voucher that stands on the
 -- project with an account of a cost element (the element whose YosoKbn of M_ZaiYosoShikibetsu, KamokuKbn '1', the
@@ -2631,7 +2632,9 @@ RETURN (
     Tsuki (Tsukisu, KikanFrom, KikanTo) AS (
         SELECT T.Tsukisu, T.KikanFrom, T.KikanTo
           FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS T
-         WHERE T.KiKbn = CAST(@KiKbn AS int) AND T.Tsukisu BETWEEN @FromOutputMonth AND @ToOutputMonth
+         WHERE T.KiKbn = CAST(@KiKbn AS int)
+           AND T.Tsukisu BETWEEN (SELECT MIN(F.Tsukisu) FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS F WHERE F.KiKbn = CAST(@KiKbn AS int) AND F.Tsuki = @FromOutputMonth)
+                             AND (SELECT MAX(F.Tsukisu) FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS F WHERE F.KiKbn = CAST(@KiKbn AS int) AND F.Tsuki = @ToOutputMonth)
     ),
     Line (BumonNaibuID, MeisaiKind, SerialNumber, Tsukisu, DenpyoDate, InputSortNumber, DenpyoNumber, KamokuNaibuID, Tekiyo,
           KazeiKbn, ZeiritsuKbn, Kari, Kashi, DaichoSortKey) AS (

@@ -575,7 +575,7 @@ Partial Public Class CZaiKanriMeisaiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiKanriMeisaiRow(ByVal Tsukisu As Integer, ByVal KanseiKbn As Integer, ByVal ParentBumonNaibuID As Integer, ByVal BumonCode As String, ByVal BumonName As String, ByVal KaishiDate As Date, ByVal ShuryoDate As Date, ByVal UkeoiJissekiSai As String, ByVal UkeoiKingakuUriagedaka As String, ByVal UkeireKinMishunyuKin As String, ByVal JikkoYosan As Decimal, ByVal ShishutsuKinSeizoGenka As String, ByVal JikkoYosanZanUriageSorieki As String, ByVal KiboRiekiGaku As Decimal, ByVal KokiDays As String, ByVal KaishuRate As String, ByVal ShokaRateRiekiRate As String, ByVal Hiritsu As Decimal, ByVal JunUriagedaka As String, ByVal MeisaiKind As Integer, ByVal UkeireKin As Decimal, ByVal Shishutsukin As Decimal, ByVal TokiSeizogenka As String) As C_ZaiKanriMeisaiRow
+        Public Overloads Function AddC_ZaiKanriMeisaiRow(ByVal Tsukisu As Integer, ByVal KanseiKbn As Integer, ByVal ParentBumonNaibuID As Integer, ByVal BumonCode As String, ByVal BumonName As String, ByVal KaishiDate As String, ByVal ShuryoDate As String, ByVal UkeoiJissekiSai As String, ByVal UkeoiKingakuUriagedaka As String, ByVal UkeireKinMishunyuKin As String, ByVal JikkoYosan As Decimal, ByVal ShishutsuKinSeizoGenka As String, ByVal JikkoYosanZanUriageSorieki As String, ByVal KiboRiekiGaku As Decimal, ByVal KokiDays As String, ByVal KaishuRate As String, ByVal ShokaRateRiekiRate As String, ByVal Hiritsu As Decimal, ByVal JunUriagedaka As String, ByVal MeisaiKind As Integer, ByVal UkeireKin As Decimal, ByVal Shishutsukin As Decimal, ByVal TokiSeizogenka As String) As C_ZaiKanriMeisaiRow
             Dim rowC_ZaiKanriMeisaiRow As C_ZaiKanriMeisaiRow = CType(Me.NewRow,C_ZaiKanriMeisaiRow)
             Dim columnValuesArray() As Object = New Object() {Tsukisu, KanseiKbn, ParentBumonNaibuID, BumonCode, BumonName, KaishiDate, ShuryoDate, UkeoiJissekiSai, UkeoiKingakuUriagedaka, UkeireKinMishunyuKin, JikkoYosan, ShishutsuKinSeizoGenka, JikkoYosanZanUriageSorieki, KiboRiekiGaku, KokiDays, KaishuRate, ShokaRateRiekiRate, Hiritsu, JunUriagedaka, MeisaiKind, UkeireKin, Shishutsukin, TokiSeizogenka}
             rowC_ZaiKanriMeisaiRow.ItemArray = columnValuesArray
@@ -638,9 +638,9 @@ Partial Public Class CZaiKanriMeisaiData
             MyBase.Columns.Add(Me.columnBumonCode)
             Me.columnBumonName = New Global.System.Data.DataColumn("BumonName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBumonName)
-            Me.columnKaishiDate = New Global.System.Data.DataColumn("KaishiDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKaishiDate = New Global.System.Data.DataColumn("KaishiDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKaishiDate)
-            Me.columnShuryoDate = New Global.System.Data.DataColumn("ShuryoDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnShuryoDate = New Global.System.Data.DataColumn("ShuryoDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShuryoDate)
             Me.columnUkeoiJissekiSai = New Global.System.Data.DataColumn("UkeoiJissekiSai", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUkeoiJissekiSai)
@@ -945,10 +945,10 @@ Partial Public Class CZaiKanriMeisaiData
             End Set
         End Property
         
-        Public Property KaishiDate() As Date
+        Public Property KaishiDate() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableC_ZaiKanriMeisai.KaishiDateColumn.ColumnName),Date)
+                    Return CType(Me(Me.tableC_ZaiKanriMeisai.KaishiDateColumn.ColumnName),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKanriMeisai' にある列 'KaishiDate' の値は DBNull です。", e)
                 End Try
@@ -969,10 +969,10 @@ Partial Public Class CZaiKanriMeisaiData
             End Set
         End Property
         
-        Public Property ShuryoDate() As Date
+        Public Property ShuryoDate() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableC_ZaiKanriMeisai.ShuryoDateColumn.ColumnName),Date)
+                    Return CType(Me(Me.tableC_ZaiKanriMeisai.ShuryoDateColumn.ColumnName),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKanriMeisai' にある列 'ShuryoDate' の値は DBNull です。", e)
                 End Try

@@ -32,9 +32,9 @@ Partial Public Class frmZaiPjKanriOutput
             End If
 
             '計算エラーチェックを行う
-            If Not (IsProjectCalcErr(uclToOutputMonth.GetTsukisu _
+            If IsProjectCalcErr(uclToOutputMonth.GetTsukisu _
                                        , IIf(Me.optOutputKbn1.Checked, "0", "1") _
-                                       , True)) Then Exit Sub
+                                       , True) Then Exit Sub
 
 
             ' Progress opens only after all checks, so their early exits leave nothing to close.

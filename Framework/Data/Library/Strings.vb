@@ -29,7 +29,9 @@ Namespace Jalnorex.Ixvorio.Framework.Library
         ''' <param name="length">文字数</param>
         ''' <param name="minusReplacement">True なら "-" を "△" に置き換える</param>
         Public Function RSetFormat(ByVal value As Object, ByVal formatString As String, ByVal length As Integer, Optional ByVal minusReplacement As Boolean = False) As String
-            Dim result As String = Microsoft.VisualBasic.Format(value, formatString)
+            ' 数値の文字列は数値として書式化し、値のないもの・数値でない文字列はそのまま（Windows の Format と同じ。Mono の Format は文字列には書式自体を返す）
+            Dim number As Object = If(TypeOf value Is String AndAlso IsNumeric(value), CDec(value), value)
+            Dim result As String = If(number Is Nothing OrElse IsDBNull(number) OrElse TypeOf number Is String, Convert.ToString(number), Microsoft.VisualBasic.Format(number, formatString))
             If minusReplacement Then result = result.Replace("-", "△")
             If length <= 0 Then Return String.Empty
             Return Microsoft.VisualBasic.RSet(Microsoft.VisualBasic.Right(result, length), length)

@@ -1,0 +1,218 @@
+Imports Jalnorex.Ixvorio.Framework.UI
+Imports Jalnorex.Ixvorio.Zai.Fw.UI
+
+''' <summary>
+''' The project-cost jobs of 062 (page 15, mnuPj*), behind the project-cost option licence (licenseInfo(1), which the
+''' seed doesn't grant): each opened as the menu opens it once the licence is granted, on the seeded client. Where a job
+''' needs a project, the test writes what its user sets up first: the project B62 (a project department, KyotsuhiBumon
+''' 5, with its dates), 仕入高 (611) made a project account of the cost element 材料費 (an element Zairyohi of its own,
+''' M_ZaiYosoShikibetsu, on a total account 材料費 that 611 totals into: the seed names no cost elements) and, where
+''' figures are read, the project's budget of 50,000 on 611 and its April purchase of 8,800; all of it, and what the
+''' jobs store, is removed at the end.
+''' </summary>
+<Collection("Database")>
+Public Class BPjJobTests
+
+    Private Const BumonNaibuID As Integer = 99621
+    Private Const SerialNumber As Integer = 99621
+    Private Const GokeiNaibuID As Integer = 99621
+
+    <Fact>
+    Public Sub InputStoresTheNewProjectWithItsDates()
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            job.Run("mnuPjInput", Sub(screen)
+                                      Find(Of JalnorexTextEditor)(screen, "txtProjectCode").Text = "942"
+                                      Find(Of JalnorexTextEditor)(screen, "txtProjectName").Text = "B62登録工事"
+                                      Find(Of JalnorexDateTimeEditor2)(screen, "txtDateKaishi").DBValue = New Date(2026, 5, 1)
+                                      Find(Of JalnorexDateTimeEditor2)(screen, "txtDateShuryo").DBValue = New Date(2026, 9, 30)
+                                      Application.DoEvents()
+                                      Find(Of Button)(screen, "btnBaseAffirmation").PerformClick()
+                                      Application.DoEvents()
+                                  End Sub, behindCheck:=True)
+            Assert.Empty(job.Errors)
+            Assert.Equal("B62登録工事", Db.Scalar("SELECT BumonName FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonCode = '942'"))
+            Assert.Equal("2026/05/01-2026/09/30", Db.Scalar("SELECT CONVERT(nvarchar(10), P.KaishiDate, 111) + '-' + CONVERT(nvarchar(10), P.ShuryoDate, 111) FROM M_ZaiProjectInfo AS P INNER JOIN M_CmmZaiKomonsakiBumonInfo AS B ON B.JimushoID = P.JimushoID AND B.NaibuID = P.NaibuID AND B.BumonNaibuID = P.BumonNaibuID WHERE B.JimushoID = '0001' AND B.NaibuID = 1 AND B.BumonCode = '942'"))
+            Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM M_ZaiHistoryMaster WHERE JimushoID = '0001' AND NaibuID = 1 AND Code = '942' AND MasterKbn = '4' AND ActionKbn = '00'")))
+        Finally
+            Db.Exec("DELETE FROM M_ZaiProjectInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID IN (SELECT BumonNaibuID FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonCode = '942')")
+            Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonCode = '942'")
+            Db.Exec("DELETE FROM M_ZaiHistoryMaster WHERE JimushoID = '0001' AND NaibuID = 1 AND Code = '942' AND MasterKbn = '4'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub OutputNameInputStoresTheChangedTitle()
+        Dim original As Object = Db.Scalar("SELECT ChohyoNameKanri FROM M_ZaiProjectChohyoName WHERE JimushoID = '0001' AND NaibuID = 1")
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            job.Run("mnuPjOutputNameInput", Sub(screen)
+                                                Find(Of JalnorexTextEditor)(screen, "txtChohyoNameKanri").DBValue = "B62管理一覧表"
+                                                Find(Of Button)(screen, "btnBaseAffirmation").PerformClick()
+                                                Application.DoEvents()
+                                            End Sub, behindCheck:=True)
+            Assert.Empty(job.Errors)
+            Assert.Equal("B62管理一覧表", Db.Scalar("SELECT ChohyoNameKanri FROM M_ZaiProjectChohyoName WHERE JimushoID = '0001' AND NaibuID = 1"))
+        Finally
+            Db.Exec("UPDATE M_ZaiProjectChohyoName SET ChohyoNameKanri = @p0 WHERE JimushoID = '0001' AND NaibuID = 1", original)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ZandakaInputStoresTheTypedOpeningBalanceOfTheProject()
+        Dim listed As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        WithProject(False, Sub()
+                               job.Run("mnuPjZandakaInput", Sub(screen)
+                                                                Dim code As Control = Find(Of Control)(screen, "uclProjectCode").Controls.Find("txtBumonCode", True).Single()
+                                                                code.Text = "B62"
+                                                                Validated(code)
+                                                                ' The month the figures are for (経過月): April, the first month of the period.
+                                                                Dim month = Find(Of ZaiFwTsukiAppointTextEditor)(screen, "uclKeikaTsuki")
+                                                                month.Value = 4
+                                                                Validated(month.Controls.Find("txtTsukiAppoint", True).Single())
+                                                                Dim sheet = Find(Of JalnorexSheetEx)(screen, "shtProjectKamokuZandakaTsuki")
+                                                                If sheet.MaxRows > 0 Then
+                                                                    listed = sheet(0, 0).Text
+                                                                    sheet(4, 0).Value = 70000D
+                                                                End If
+                                                                screen.Close()
+                                                                Application.DoEvents()
+                                                            End Sub, behindCheck:=True)
+                               Assert.Empty(job.Errors)
+                               Assert.Equal("611", listed)
+                               ' Account 6 (611), current period, month 0 (the opening row), on the debit side of a debit account.
+                               Assert.Equal("6 1 0 70000 0", Db.Scalar("SELECT CAST(KamokuNaibuID AS nvarchar(9)) + ' ' + KiKbn + ' ' + CAST(Tsukisu AS nvarchar(9)) + ' ' + CAST(CAST(KarikataHasseiGaku AS int) AS nvarchar(20)) + ' ' + CAST(CAST(KashikataHasseiGaku AS int) AS nvarchar(20)) FROM M_ZaiProjectKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID))
+                           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub KeisanTotalsTheProjectsVoucherIntoItsBalance()
+        Dim job As New BMenuJob(Function(f) False)
+        WithProject(True, Sub()
+                              job.Run("mnuPjKeisan", Sub(screen) BMenuJob.Press(screen, 10), behindCheck:=True)
+                              Assert.Empty(job.Errors)
+                              Assert.Equal(8800D, CDec(Db.Scalar("SELECT SUM(KarikataHasseiGaku) FROM M_ZaiProjectKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0 AND KamokuNaibuID = 6 AND KiKbn = '1' AND Tsukisu = 1", BumonNaibuID)))
+                          End Sub)
+    End Sub
+
+    ''' <summary>The cost outputs after the cost calculation (F10 of mnuPjKeisan), April printed: the project's material cost of the month, and where they show it its budget.</summary>
+    <Theory>
+    <InlineData("mnuPjRengetsuOutput", "ZaiPjGenkaRengetsuOutputEdit", " Zairyo1\(1\): +8,800\r?$", "B62")>
+    <InlineData("mnuPjGenkaOutput", "ZaiPjGenkaOutputEdit", " Togetsu1\(1\): +8,800\r?$", "B62")>
+    <InlineData("mnuPjDaichoOutput", "ZaiPjDaichoOutputEdit", " Zairyohi\(1\): +8,800\r?$", " ZairyohiYosan: +50,000")>
+    <InlineData("mnuPjKanriOutput", "ZaiPjKanriOutputEdit", " PjCode1: B62\r?$", " JikkoYosan1: +50,000")>
+    Public Sub CostOutputsPrintTheProjectsFiguresOfTheMonth(menuID As String, report As String, line As String, also As String)
+        Dim job As New BMenuJob(Function(f) False)
+        Dim reports As String() = Nothing
+        WithProject(True, Sub() reports = Printed.Reports(report, Sub()
+                                                                     job.Run("mnuPjKeisan", Sub(screen) BMenuJob.Press(screen, 10), behindCheck:=True)
+                                                                     job.Run(menuID, Sub(screen) PrintApril(screen), behindCheck:=True)
+                                                                 End Sub))
+        Assert.Empty(job.Errors)
+        Dim text As String = Assert.Single(reports)
+        Assert.Matches(New System.Text.RegularExpressions.Regex(line, System.Text.RegularExpressions.RegexOptions.Multiline), text)
+        Assert.Matches(also, text)
+    End Sub
+
+    ''' <summary>Rule of the project registration (frmZaiPjInput): an end date before the start is refused on the end date, and nothing is stored.</summary>
+    <Fact>
+    Public Sub InputRefusesAnEndDateBeforeTheStart()
+        Dim endMarked As Boolean
+        Dim startMarked As Boolean = True
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuPjInput", Sub(screen)
+                                  Dim startDate = Find(Of JalnorexDateTimeEditor2)(screen, "txtDateKaishi")
+                                  Dim endDate = Find(Of JalnorexDateTimeEditor2)(screen, "txtDateShuryo")
+                                  Find(Of JalnorexTextEditor)(screen, "txtProjectCode").Text = "941"
+                                  Find(Of JalnorexTextEditor)(screen, "txtProjectName").Text = "B62工事"
+                                  startDate.DBValue = New Date(2026, 6, 1)
+                                  endDate.DBValue = New Date(2026, 5, 1)
+                                  Application.DoEvents()
+                                  Find(Of Button)(screen, "btnBaseAffirmation").PerformClick()
+                                  Application.DoEvents()
+                                  endMarked = endDate.IsError
+                                  startMarked = startDate.IsError
+                                  ' The entry is cleared, so the screen closes without asking to save it.
+                                  endDate.ClearError()
+                                  Find(Of JalnorexTextEditor)(screen, "txtProjectCode").Text = ""
+                                  Find(Of JalnorexTextEditor)(screen, "txtProjectName").Text = ""
+                                  startDate.DBValue = DBNull.Value
+                                  endDate.DBValue = DBNull.Value
+                                  Application.DoEvents()
+                              End Sub, behindCheck:=True)
+        Assert.Empty(job.Errors)
+        Assert.True(endMarked, "the end date is not marked in error")
+        Assert.False(startMarked, "the start date is marked in error")
+        Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonCode = '941'")))
+    End Sub
+
+    ''' <summary>Rule of the report-name job (frmZaiPjOutputNameInput): a blank title keeps the screen open and stores nothing.</summary>
+    <Fact>
+    Public Sub OutputNameInputKeepsABlankTitleFromBeingStored()
+        Dim before As Object = Db.Scalar("SELECT ChohyoNameYosan FROM M_ZaiProjectChohyoName WHERE JimushoID = '0001' AND NaibuID = 1")
+        Dim staysOpen As Boolean
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuPjOutputNameInput", Sub(screen)
+                                            Dim title = Find(Of JalnorexTextEditor)(screen, "txtChohyoNameYosan")
+                                            title.DBValue = ""
+                                            Find(Of Button)(screen, "btnBaseAffirmation").PerformClick()
+                                            Application.DoEvents()
+                                            staysOpen = Not screen.IsDisposed AndAlso screen.Visible
+                                            If staysOpen Then title.DBValue = before
+                                        End Sub, behindCheck:=True)
+        Assert.Empty(job.Errors)
+        Assert.True(staysOpen, "the screen closed with a blank title")
+        Assert.Equal(before, Db.Scalar("SELECT ChohyoNameYosan FROM M_ZaiProjectChohyoName WHERE JimushoID = '0001' AND NaibuID = 1"))
+    End Sub
+
+    ''' <summary>Writes the project (and, with figures, its budget and April purchase), runs the body, removes them and what the jobs stored.</summary>
+    Private Shared Sub WithProject(withFigures As Boolean, body As Action)
+        Dim balances As Integer = CInt(Db.Scalar("SELECT COUNT(*) FROM M_ZaiKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1"))
+        Dim yoso As Object = Db.Scalar("SELECT YosoKbn FROM M_ZaiKanjoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 6")
+        Dim shukeisaki As Object = Db.Scalar("SELECT ShukeisakiNaibuID FROM M_ZaiKanjoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 6")
+        Try
+            Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, @p0, 'B62', N'B62工事', '', '5', '0', '0', '0', 1)", BumonNaibuID)
+            Db.Exec("INSERT INTO M_ZaiProjectInfo (JimushoID, NaibuID, BumonNaibuID, KaishiDate, ShuryoDate, KanseiSetteiKbn, BumonCode) VALUES ('0001', 1, @p0, @p1, @p2, 0, 'B62')", BumonNaibuID, New Date(2026, 4, 1), New Date(2027, 3, 31))
+            Db.Exec("INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn) VALUES ('0001', 1, 'Zairyohi', 'Z9', '1')")
+            Db.Exec("INSERT INTO M_ZaiGokeiKamoku (JimushoID, NaibuID, GokeiNaibuID, GokeiCode, GokeiCodeChar, GokeiName, HyojiName, YosoKbn, KariKashiKbn, BSPLKbn, ShiyoKbn, HyoKbn, GyoKbn, LevelKbn, SeifuKbn, ShukeisakiNaibuID, BumonShiyoKbn, ProjectShiyoKbn) VALUES ('0001', 1, @p0, @p0, '9962', N'材料費', N'材料費', 'Z9', '0', 'P', '1', 0, 0, '0', '0', 0, 0, 1)", GokeiNaibuID)
+            Db.Exec("UPDATE M_ZaiKanjoKamoku SET ProjectShiyoKbn = 1, YosoKbn = 'Z9', ShukeisakiNaibuID = @p0 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 6", GokeiNaibuID)
+            If withFigures Then
+                Db.Exec("INSERT INTO M_ZaiProjectYosan (JimushoID, NaibuID, BumonNaibuID, KamokuNaibuID, YosanGaku) VALUES ('0001', 1, @p0, 6, 50000)", BumonNaibuID)
+                Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 6, @p2, 8800, 1, 8800, 8800)",
+                        SerialNumber, New Date(2026, 4, 25), BumonNaibuID)
+            End If
+            body()
+        Finally
+            Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber)
+            For Each table As String In {"M_ZaiProjectYosan", "M_ZaiProjectKamokuZandaka", "M_ZaiBumonKamokuZandaka", "M_ZaiProjectInfo", "M_CmmZaiKomonsakiBumonInfo"}
+                Db.Exec("DELETE FROM " & table & " WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID)
+            Next
+            If balances = 0 Then Db.Exec("DELETE FROM M_ZaiKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1")
+            Db.Exec("UPDATE M_ZaiKanjoKamoku SET ProjectShiyoKbn = 0, YosoKbn = @p0, ShukeisakiNaibuID = @p1 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 6", yoso, shukeisaki)
+            Db.Exec("DELETE FROM M_ZaiGokeiKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND GokeiNaibuID = @p0", GokeiNaibuID)
+            Db.Exec("DELETE FROM M_ZaiYosoShikibetsu WHERE JimushoID = '0001' AND NaibuID = 1 AND YosoShikibetsuID = 'Zairyohi' AND YosoKbn = 'Z9'")
+        End Try
+    End Sub
+
+    ''' <summary>An output screen's April (the months it has) printed as PDF.</summary>
+    Private Shared Sub PrintApril(screen As Form)
+        For Each name As String In {"uclFromOutputMonth", "uclToOutputMonth", "uclOutputMonth"}
+            For Each editor In screen.Controls.Find(name, True).OfType(Of ZaiFwTsukiAppointTextEditor)()
+                editor.Value = 4
+            Next
+        Next
+        Find(Of RadioButton)(screen, "optPdf").Checked = True
+        BMenuJob.Press(screen, 9)
+    End Sub
+
+    Private Shared Function Find(Of T As Control)(screen As Form, name As String) As T
+        Return DirectCast(screen.Controls.Find(name, True).Single(), T)
+    End Function
+
+    Private Shared Sub Validated(c As Control)
+        GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+End Class
