@@ -32,7 +32,7 @@ Public Class KKsXBRLJobTests
             If file IsNot Nothing AndAlso IO.File.Exists(file) Then IO.File.Delete(file)
         End Try
         Assert.Empty(job.Errors)
-        Assert.Contains("OK [Zai_Inf_XBRLOutputEnd]", job.Messages)
+        Assert.Contains("OK XBRL決算書データを作成しました。", job.Messages)
         Assert.NotNull(written)
         Assert.Contains("<Komonsaki ID=""1001"" Name=""サンプル商事株式会社""", written)
         Assert.Contains("<Kamoku Code=""135"" Name=""売掛金"" Kari=""80000"" Kashi=""0"" />", written)
