@@ -32,7 +32,7 @@ Public Class CCfKamokuSaiInyoTests
             Dim job As New BMenuJob(Function(f) False)
             CCfCashFlowOn.Run("1", Sub() job.Run("mnuCfKamokuSaiInyo", Sub(frm) BMenuJob.Press(frm, 10)))
             Assert.Empty(job.Errors)
-            Assert.True(job.Messages.Any(Function(m) m.Contains("Zai_Con_CfUpdateKamokuInfo")), "F10 asked nothing: " & String.Join(" | ", job.Messages))
+            Assert.True(job.Messages.Any(Function(m) m.Contains("キャッシュ・フロー科目情報を更新します。")), "F10 asked nothing: " & String.Join(" | ", job.Messages))
 
             Dim after = New ZaiCfKamokuInputLogicGW().GetCFKamoku(context).M_ZaiCFKamoku
             Assert.Equal("再引用テスト", after.Single().CFKamokuName)

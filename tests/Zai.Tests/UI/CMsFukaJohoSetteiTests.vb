@@ -24,7 +24,7 @@ Public Class CMsFukaJohoSetteiTests
                                            End Sub)
             Assert.Empty(job.Errors)
             Assert.True(closed, "the screen did not close")
-            Assert.True(job.Messages.Any(Function(m) m.Contains("Zai_Con_MakeFukaInfo")), "the close asked nothing: " & String.Join(" | ", job.Messages))
+            Assert.True(job.Messages.Any(Function(m) m.Contains("付加情報を作成します。")), "the close asked nothing: " & String.Join(" | ", job.Messages))
 
             Dim saved = New ZaiMsFukaJohoSetteiBusinessLogicGW().GetData(context)
             Assert.True(saved.ZaiBasicInfoData.M_ZaiBasicInfo(0).UchiwakeshoShiyoKbn)

@@ -53,8 +53,8 @@ Public Class KGtNenIkkatsuFurikaeJobTests
         End Using
         Assert.Empty(job.Errors)
         Assert.Equal(2, job.Messages.Count)
-        Assert.Contains("Zai_Con_Under13NenIkkatsuFurikae", job.Messages(0))
-        Assert.Contains("Zai_Inf_ShoriEnd", job.Messages(1))
+        Assert.Contains("年一括振替を13月より前の月に計上します。", job.Messages(0))
+        Assert.Contains("処理が終了しました。", job.Messages(1))
         Assert.True(closed)
         Assert.Equal(2000D, Convert.ToDecimal(kari))
     End Sub

@@ -265,7 +265,7 @@ Public Class U1GuideAndSettingPageTests
                                                  End Sub)
                      End Sub)
         Assert.True(e.Cancel, "an account code of no account was let through")
-        Assert.Contains("Zai_Err_KamokuCode", If(failure, ""))
+        Assert.Contains("科目コードが正しくありません。", If(failure, ""))
     End Sub
 
     <Fact>
