@@ -1031,23 +1031,13 @@ UPDATE M_FwkReportList SET FormName = N'消費税計算内訳表(貸倒)' WHERE 
 UPDATE M_FwkReportList SET FormName = N'消費税計算内訳表(課税仕入明細)' WHERE GroupCode = N'ShKeisanKazeiShiireMeisai';
 
 -- ===== issue 17: the menu buttons' words: the menu rows named by their MenuID, named by the screen's own title (its
--- Designer or code: 日計表作成, スマート・ストレージ取込) or else the words the code gives the button's job (the Kb report
--- constants' comments, the page's comment 金融機関格付要素出力, the class comment スマート請求(売掛金入力))
-UPDATE M_ZaiMenuControl SET MenuName = N'5期売上利益比較' WHERE JimushoID = N'0001' AND MenuID = N'mnuKb2GokiUriageRiekiKankei';
-UPDATE M_ZaiMenuControl SET MenuName = N'3期月別' WHERE JimushoID = N'0001' AND MenuID = N'mnuKb2SankiTsukibetsu';
-UPDATE M_ZaiMenuControl SET MenuName = N'Zチャート' WHERE JimushoID = N'0001' AND MenuID = N'mnuKb2ZChart';
-UPDATE M_ZaiMenuControl SET MenuName = N'3期比較PL構成比率' WHERE JimushoID = N'0001' AND MenuID = N'mnuKb2SankiHikakuPlKosei';
-UPDATE M_ZaiMenuControl SET MenuName = N'3期比較BS構成比' WHERE JimushoID = N'0001' AND MenuID = N'mnuKb2SankiHikakuBsKosei';
-UPDATE M_ZaiMenuControl SET MenuName = N'損益・財政状態の構成比率' WHERE JimushoID = N'0001' AND MenuID = N'mnuKb2BsPlKosei';
-UPDATE M_ZaiMenuControl SET MenuName = N'業績推移グラフ' WHERE JimushoID = N'0001' AND MenuID = N'mnuKb2GyosekiSuii';
-UPDATE M_ZaiMenuControl SET MenuName = N'比較損益2分岐点グラフ' WHERE JimushoID = N'0001' AND MenuID = N'mnuKb2HikakuSonnekiBunkiten';
+-- Designer or code: 日計表作成, スマート・ストレージ取込) or else the words the code gives the button's job (the method's
+-- comment 経営自己診断, the page's comment 金融機関格付要素出力, the class comment スマート請求(売掛金入力))
 UPDATE M_ZaiMenuControl SET MenuName = N'経営自己診断' WHERE JimushoID = N'0001' AND MenuID = N'mnuKbKeieiJikoShindan';
 UPDATE M_ZaiMenuControl SET MenuName = N'金融機関格付要素出力' WHERE JimushoID = N'0001' AND MenuID = N'mnuKsKinyuKakudukeOutput';
 UPDATE M_ZaiMenuControl SET MenuName = N'スマート請求(売掛金入力)取込' WHERE JimushoID = N'0001' AND MenuID = N'mnuFtSmartSeikyuDataImport';
 UPDATE M_ZaiMenuControl SET MenuName = N'スマート・ストレージ取込' WHERE JimushoID = N'0001' AND MenuID = N'mnuFtSmartStorageImport';
 UPDATE M_ZaiMenuControl SET MenuName = N'BillOneファイル取込' WHERE JimushoID = N'0001' AND MenuID = N'mnuFtBillOneFileImport';
-UPDATE M_ZaiMenuControl SET MenuName = N'二期比較損益計算書出力' WHERE JimushoID = N'0001' AND MenuID = N'mnuGtNikiHikakuSonnekiOutput';
-UPDATE M_ZaiMenuControl SET MenuName = N'二期比較貸借対照表出力' WHERE JimushoID = N'0001' AND MenuID = N'mnuGtNikiHikakuTaishakuOutput';
 UPDATE M_ZaiMenuControl SET MenuName = N'日計表作成' WHERE JimushoID = N'0001' AND MenuID = N'mnuSwNikkeiHyo';
 UPDATE M_ZaiMenuControl SET MenuName = N'端末環境設定' WHERE JimushoID = N'0001' AND MenuID = N'mnuCmmMachineSetting';
 
