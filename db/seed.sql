@@ -952,6 +952,11 @@ INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUs
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_con_ShTsumiageFutekiyo', N'', N'積上げ計算を適用しません。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_err_ShNenIkkatsuWirimodoshiTsumiage', N'', N'年一括の割戻しと積上げは同時に選べません。', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_inf_ShNiwaritokurei', N'', N'2割特例を適用できます。', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Kkt_Err_NotFoundClient', N'', N'指定した顧問先が見つかりません。', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Shz_Con_DataUpdate', N'', N'前期の消費税情報を引用して内容を更新します。よろしいですか？', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Shz_Err_NotFoundKisu', N'', N'今期の期数が登録されていません。', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Shz_Err_TokureiChofuku', N'', N'軽減税率の特例5-2は他の特例と同時に選べません。', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Shz_Err_Tokurei_K_UriageOver', N'', N'課税売上高が5千万円を超えるため軽減税率の特例は使えません。', N'zai01', N'2026-04-01');
 
 -- ===== issue 17: the report list (帳票名/部数) of every print screen: GroupCode as the screen asks for it (its Designer's
 -- GroupCode, or the codes its Load and option handlers pass to GetReportList), ClassName1 the report edit class its code
@@ -1088,23 +1093,13 @@ UPDATE M_FwkReportList SET FormName = N'消費税計算内訳表(貸倒)' WHERE 
 UPDATE M_FwkReportList SET FormName = N'消費税計算内訳表(課税仕入明細)' WHERE GroupCode = N'ShKeisanKazeiShiireMeisai';
 
 -- ===== issue 17: the menu buttons' words: the menu rows named by their MenuID, named by the screen's own title (its
--- Designer or code: 日計表作成, スマート・ストレージ取込) or else the words the code gives the button's job (the Kb report
--- constants' comments, the page's comment 金融機関格付要素出力, the class comment スマート請求(売掛金入力))
-UPDATE M_ZaiMenuControl SET MenuName = N'5期売上利益比較' WHERE JimushoID = N'0001' AND MenuID = N'mnuKb2GokiUriageRiekiKankei';
-UPDATE M_ZaiMenuControl SET MenuName = N'3期月別' WHERE JimushoID = N'0001' AND MenuID = N'mnuKb2SankiTsukibetsu';
-UPDATE M_ZaiMenuControl SET MenuName = N'Zチャート' WHERE JimushoID = N'0001' AND MenuID = N'mnuKb2ZChart';
-UPDATE M_ZaiMenuControl SET MenuName = N'3期比較PL構成比率' WHERE JimushoID = N'0001' AND MenuID = N'mnuKb2SankiHikakuPlKosei';
-UPDATE M_ZaiMenuControl SET MenuName = N'3期比較BS構成比' WHERE JimushoID = N'0001' AND MenuID = N'mnuKb2SankiHikakuBsKosei';
-UPDATE M_ZaiMenuControl SET MenuName = N'損益・財政状態の構成比率' WHERE JimushoID = N'0001' AND MenuID = N'mnuKb2BsPlKosei';
-UPDATE M_ZaiMenuControl SET MenuName = N'業績推移グラフ' WHERE JimushoID = N'0001' AND MenuID = N'mnuKb2GyosekiSuii';
-UPDATE M_ZaiMenuControl SET MenuName = N'比較損益2分岐点グラフ' WHERE JimushoID = N'0001' AND MenuID = N'mnuKb2HikakuSonnekiBunkiten';
+-- Designer or code: 日計表作成, スマート・ストレージ取込) or else the words the code gives the button's job (the method's
+-- comment 経営自己診断, the page's comment 金融機関格付要素出力, the class comment スマート請求(売掛金入力))
 UPDATE M_ZaiMenuControl SET MenuName = N'経営自己診断' WHERE JimushoID = N'0001' AND MenuID = N'mnuKbKeieiJikoShindan';
 UPDATE M_ZaiMenuControl SET MenuName = N'金融機関格付要素出力' WHERE JimushoID = N'0001' AND MenuID = N'mnuKsKinyuKakudukeOutput';
 UPDATE M_ZaiMenuControl SET MenuName = N'スマート請求(売掛金入力)取込' WHERE JimushoID = N'0001' AND MenuID = N'mnuFtSmartSeikyuDataImport';
 UPDATE M_ZaiMenuControl SET MenuName = N'スマート・ストレージ取込' WHERE JimushoID = N'0001' AND MenuID = N'mnuFtSmartStorageImport';
 UPDATE M_ZaiMenuControl SET MenuName = N'BillOneファイル取込' WHERE JimushoID = N'0001' AND MenuID = N'mnuFtBillOneFileImport';
-UPDATE M_ZaiMenuControl SET MenuName = N'二期比較損益計算書出力' WHERE JimushoID = N'0001' AND MenuID = N'mnuGtNikiHikakuSonnekiOutput';
-UPDATE M_ZaiMenuControl SET MenuName = N'二期比較貸借対照表出力' WHERE JimushoID = N'0001' AND MenuID = N'mnuGtNikiHikakuTaishakuOutput';
 UPDATE M_ZaiMenuControl SET MenuName = N'日計表作成' WHERE JimushoID = N'0001' AND MenuID = N'mnuSwNikkeiHyo';
 UPDATE M_ZaiMenuControl SET MenuName = N'端末環境設定' WHERE JimushoID = N'0001' AND MenuID = N'mnuCmmMachineSetting';
 
