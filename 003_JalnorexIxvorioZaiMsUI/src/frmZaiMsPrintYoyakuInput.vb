@@ -205,7 +205,7 @@ Public Class frmZaiMsPrintYoyakuInput
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub frmZaiMsPrintYoyakuInput_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub frmZaiMsPrintYoyakuInput_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
 
         Dim _drPrintYoyakuRows As DataRow()
         Dim _irwPrintYoyaku As ZaiPrintYoyakuData.M_ZaiPrintYoyakuRow

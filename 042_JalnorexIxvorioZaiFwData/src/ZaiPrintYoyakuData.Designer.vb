@@ -661,6 +661,8 @@ Partial Public Class ZaiPrintYoyakuData
             MyBase.Columns.Add(Me.columnOutputStyleUIClassName)
             Me.columnOutputStyleTreeNodeName = New Global.System.Data.DataColumn("OutputStyleTreeNodeName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOutputStyleTreeNodeName)
+            ' a reservation is the client's row of its group (ZaiDacBase.UpdateInfo updates by the key)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnJimushoID, Me.columnNaibuID, Me.columnYoyakuGroupCode}, true))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
