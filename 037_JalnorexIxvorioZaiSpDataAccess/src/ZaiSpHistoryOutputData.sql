@@ -5,6 +5,8 @@
 -- accounts, sub-accounts and departments (as 024 GetShiwakeDenpyo.sql joins them), the input-kind name (KbnNameID 1), the
 -- tax rate, the billing kind's display name, the tax amount (the one of the four tax columns the voucher uses) and Œˆ
 -- for settlement vouchers. The create logic groups the versions of a voucher, so they come together in Renban order.
+-- OpeDate, which the create logic reads on every row, is the time the row notes (TimeStampDate); a row written
+-- without one (the writers that copy history rows through a data set) gives its last update, else its voucher's date.
 -- The parameters as the DAC binds them:
 -- @Kikbn the year ('1' current, '0' the next), @FromMonth/@ToMonth its months as the month editor shows them (the
 --   calendar month, 13 the settlement), compared by their place in the year (UF_ZaiFwGetTsukiInfo's Tsukisu);
@@ -18,7 +20,7 @@ SELECT H.SerialNumber,
        H.ActionKinoKbn,
        H.DeleteKbn,
        H.Renban,
-       H.TimeStampDate AS OpeDate,
+       COALESCE(H.TimeStampDate, H.LastUpdateTime, H.DenpyoDate) AS OpeDate,
        H.DenpyoNumber,
        CASE WHEN H.DenpyoDate >= '2019-05-01' THEN N'—ß˜a' WHEN H.DenpyoDate >= '1989-01-08' THEN N'•½¬' ELSE N'º˜a' END AS DenpyoDateEra,
        RIGHT('0' + CAST(YEAR(H.DenpyoDate) - CASE WHEN H.DenpyoDate >= '2019-05-01' THEN 2018 WHEN H.DenpyoDate >= '1989-01-08' THEN 1988 ELSE 1925 END AS nvarchar(4)), 2) AS DenpyoDateYear,
@@ -72,8 +74,8 @@ SELECT H.SerialNumber,
                      AND (SELECT MAX(T.Tsukisu) FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, CAST(@Kikbn AS int)) AS T WHERE T.KiKbn = CAST(@Kikbn AS int) AND T.Tsuki = @ToMonth)
    AND (@KessanShiwakeKbn = 1 OR ISNULL(H.KessanKbn, '0') NOT IN ('1', '2'))
    AND ((@FromNumber = 0 AND @ToNumber = 0) OR H.SerialNumber BETWEEN @FromNumber AND @ToNumber)
-   AND (@OpeFromDate IS NULL OR CAST(H.TimeStampDate AS datetime) >= @OpeFromDate)
-   AND (@OpeToDate IS NULL OR CAST(H.TimeStampDate AS datetime) < DATEADD(day, 1, @OpeToDate))
+   AND (@OpeFromDate IS NULL OR CAST(COALESCE(H.TimeStampDate, H.LastUpdateTime, H.DenpyoDate) AS datetime) >= @OpeFromDate)
+   AND (@OpeToDate IS NULL OR CAST(COALESCE(H.TimeStampDate, H.LastUpdateTime, H.DenpyoDate) AS datetime) < DATEADD(day, 1, @OpeToDate))
    AND (ISNULL(@OpeUserID, '') = '' OR H.UserID = @OpeUserID)
    AND (@DenpyoDateFrom IS NULL OR CAST(H.DenpyoDate AS datetime) BETWEEN @DenpyoDateFrom AND @DenpyoDateTo)
    AND (@KingakuFrom IS NULL OR H.Kingaku >= @KingakuFrom)
