@@ -535,7 +535,7 @@ Partial Public Class CZaiNikiHikakuShisanOutputHeaderData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiNikiHikakuShisanOutputHeaderRow(ByVal RuikeiKikan As String, ByVal KomonsakiName As String, ByVal KomonsakiID As String, ByVal ChohyoFukudai As String, ByVal ShukeiNendoJiGengo As String, ByVal ShukeiNendoJiYear As Integer, ByVal ShukeiNendoJiMonth As Integer, ByVal ShukeiNendoJiDay As Integer, ByVal ShukeiNendoItaruGengo As String, ByVal ShukeiNendoItaruMonth As Integer, ByVal ShukeiNendoItaruDay As Integer, ByVal ShutsuryokuGengo As String, ByVal ShutsuryokuYear As Integer, ByVal ShutsuryokuTsuki As Integer, ByVal ShutsuryokuTsukime As String, ByVal KingakuTanni As String, ByVal TitleDoKingaku As Decimal, ByVal KaikeiJimushoName As String, ByVal ShukeiNendoItaruYear As Integer) As C_ZaiNikiHikakuShisanOutputHeaderRow
+        Public Overloads Function AddC_ZaiNikiHikakuShisanOutputHeaderRow(ByVal RuikeiKikan As String, ByVal KomonsakiName As String, ByVal KomonsakiID As String, ByVal ChohyoFukudai As String, ByVal ShukeiNendoJiGengo As String, ByVal ShukeiNendoJiYear As Integer, ByVal ShukeiNendoJiMonth As Integer, ByVal ShukeiNendoJiDay As Integer, ByVal ShukeiNendoItaruGengo As String, ByVal ShukeiNendoItaruMonth As Integer, ByVal ShukeiNendoItaruDay As Integer, ByVal ShutsuryokuGengo As String, ByVal ShutsuryokuYear As Integer, ByVal ShutsuryokuTsuki As Integer, ByVal ShutsuryokuTsukime As String, ByVal KingakuTanni As String, ByVal TitleDoKingaku As String, ByVal KaikeiJimushoName As String, ByVal ShukeiNendoItaruYear As Integer) As C_ZaiNikiHikakuShisanOutputHeaderRow
             Dim rowC_ZaiNikiHikakuShisanOutputHeaderRow As C_ZaiNikiHikakuShisanOutputHeaderRow = CType(Me.NewRow,C_ZaiNikiHikakuShisanOutputHeaderRow)
             Dim columnValuesArray() As Object = New Object() {RuikeiKikan, KomonsakiName, KomonsakiID, ChohyoFukudai, ShukeiNendoJiGengo, ShukeiNendoJiYear, ShukeiNendoJiMonth, ShukeiNendoJiDay, ShukeiNendoItaruGengo, ShukeiNendoItaruMonth, ShukeiNendoItaruDay, ShutsuryokuGengo, ShutsuryokuYear, ShutsuryokuTsuki, ShutsuryokuTsukime, KingakuTanni, TitleDoKingaku, KaikeiJimushoName, ShukeiNendoItaruYear}
             rowC_ZaiNikiHikakuShisanOutputHeaderRow.ItemArray = columnValuesArray
@@ -616,7 +616,7 @@ Partial Public Class CZaiNikiHikakuShisanOutputHeaderData
             MyBase.Columns.Add(Me.columnShutsuryokuTsukime)
             Me.columnKingakuTanni = New Global.System.Data.DataColumn("KingakuTanni", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKingakuTanni)
-            Me.columnTitleDoKingaku = New Global.System.Data.DataColumn("TitleDoKingaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTitleDoKingaku = New Global.System.Data.DataColumn("TitleDoKingaku", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTitleDoKingaku)
             Me.columnKaikeiJimushoName = New Global.System.Data.DataColumn("KaikeiJimushoName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKaikeiJimushoName)
@@ -1157,10 +1157,10 @@ Partial Public Class CZaiNikiHikakuShisanOutputHeaderData
             End Set
         End Property
         
-        Public Property TitleDoKingaku() As Decimal
+        Public Property TitleDoKingaku() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiNikiHikakuShisanOutputHeader.TitleDoKingakuColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiNikiHikakuShisanOutputHeader.TitleDoKingakuColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNikiHikakuShisanOutputHeader' にある列 'TitleDoKingaku' の値は DBNull です。", e)
                 End Try

@@ -555,7 +555,7 @@ Partial Public Class CZaiNikiHikakuShisanOutputMeisaiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiNikiHikakuShisanOutputMeisaiRow(ByVal HyoKbn As Integer, ByVal Kakko1 As String, ByVal GyoKbn As Integer, ByVal KamokuName As String, ByVal Hiritsu1 As String, ByVal Hiritsu2 As String, ByVal Zogenritsu As Decimal, ByVal HojoName As String, ByVal Kakko2 As String, ByVal KamokuCode As Integer, ByVal HojoCode As String, ByVal ZengetsuZandaka As Decimal, ByVal Karikata As String, ByVal Kashikata As String, ByVal Zandaka As Decimal, ByVal ZennenDogetsuZandaka As Decimal, ByVal Zogengaku As Decimal, ByVal KasenKbn As String, ByVal AmikakeKbn As String, ByVal GyoRenban As Integer, ByVal InyoKamokuNaibuID As Integer) As C_ZaiNikiHikakuShisanOutputMeisaiRow
+        Public Overloads Function AddC_ZaiNikiHikakuShisanOutputMeisaiRow(ByVal HyoKbn As Integer, ByVal Kakko1 As String, ByVal GyoKbn As Integer, ByVal KamokuName As String, ByVal Hiritsu1 As String, ByVal Hiritsu2 As String, ByVal Zogenritsu As Decimal, ByVal HojoName As String, ByVal Kakko2 As String, ByVal KamokuCode As Integer, ByVal HojoCode As String, ByVal ZengetsuZandaka As Decimal, ByVal Karikata As Decimal, ByVal Kashikata As Decimal, ByVal Zandaka As Decimal, ByVal ZennenDogetsuZandaka As Decimal, ByVal Zogengaku As Decimal, ByVal KasenKbn As String, ByVal AmikakeKbn As String, ByVal GyoRenban As Integer, ByVal InyoKamokuNaibuID As Integer) As C_ZaiNikiHikakuShisanOutputMeisaiRow
             Dim rowC_ZaiNikiHikakuShisanOutputMeisaiRow As C_ZaiNikiHikakuShisanOutputMeisaiRow = CType(Me.NewRow,C_ZaiNikiHikakuShisanOutputMeisaiRow)
             Dim columnValuesArray() As Object = New Object() {HyoKbn, Kakko1, GyoKbn, KamokuName, Hiritsu1, Hiritsu2, Zogenritsu, HojoName, Kakko2, KamokuCode, HojoCode, ZengetsuZandaka, Karikata, Kashikata, Zandaka, ZennenDogetsuZandaka, Zogengaku, KasenKbn, AmikakeKbn, GyoRenban, InyoKamokuNaibuID}
             rowC_ZaiNikiHikakuShisanOutputMeisaiRow.ItemArray = columnValuesArray
@@ -630,9 +630,9 @@ Partial Public Class CZaiNikiHikakuShisanOutputMeisaiData
             MyBase.Columns.Add(Me.columnHojoCode)
             Me.columnZengetsuZandaka = New Global.System.Data.DataColumn("ZengetsuZandaka", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZengetsuZandaka)
-            Me.columnKarikata = New Global.System.Data.DataColumn("Karikata", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKarikata = New Global.System.Data.DataColumn("Karikata", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKarikata)
-            Me.columnKashikata = New Global.System.Data.DataColumn("Kashikata", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKashikata = New Global.System.Data.DataColumn("Kashikata", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKashikata)
             Me.columnZandaka = New Global.System.Data.DataColumn("Zandaka", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZandaka)
@@ -1087,10 +1087,10 @@ Partial Public Class CZaiNikiHikakuShisanOutputMeisaiData
             End Set
         End Property
         
-        Public Property Karikata() As String
+        Public Property Karikata() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiNikiHikakuShisanOutputMeisai.KarikataColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiNikiHikakuShisanOutputMeisai.KarikataColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNikiHikakuShisanOutputMeisai' にある列 'Karikata' の値は DBNull です。", e)
                 End Try
@@ -1111,10 +1111,10 @@ Partial Public Class CZaiNikiHikakuShisanOutputMeisaiData
             End Set
         End Property
         
-        Public Property Kashikata() As String
+        Public Property Kashikata() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiNikiHikakuShisanOutputMeisai.KashikataColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiNikiHikakuShisanOutputMeisai.KashikataColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNikiHikakuShisanOutputMeisai' にある列 'Kashikata' の値は DBNull です。", e)
                 End Try

@@ -30,15 +30,7 @@ Public Class ZaiGtNikiHikakuShisanhyoOutputEdit
         Dim header As DataRow = customInfo.NikiHikakuShisanhyoOutputHeaderDs(customInfo.HairetsuNumber).Tables(0).Rows(0)
         AddHeaderText("txtKomonsakiName", Convert.ToString(header("KomonsakiName")) & "　" & Convert.ToString(header("ChohyoFukudai")))
         AddHeaderText("txtKikan", WarekiText(header("ShutsuryokuGengo"), header("ShutsuryokuYear"), header("ShutsuryokuTsuki")) & "　" & Convert.ToString(header("RuikeiKikan")) & "　（単位：" & Convert.ToString(header("KingakuTanni")) & "）")
-        ' 借方・貸方は明細データでは文字列の列なので、金額の書式が付くよう数値の列にして渡す
-        Dim meisai As DataTable = customInfo.NikiHikakuShisanhyoOutputMeisaiDs(customInfo.HairetsuNumber).Tables(0)
-        Dim table As DataTable = meisai.Clone()
-        table.Columns("Karikata").DataType = GetType(Decimal)
-        table.Columns("Kashikata").DataType = GetType(Decimal)
-        For Each row As DataRow In meisai.Rows
-            table.ImportRow(row)
-        Next
-        Me.DataSource = table
+        Me.DataSource = customInfo.NikiHikakuShisanhyoOutputMeisaiDs(customInfo.HairetsuNumber).Tables(0)
     End Sub
 
 End Class

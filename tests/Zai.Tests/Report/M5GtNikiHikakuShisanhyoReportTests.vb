@@ -28,8 +28,8 @@ Public Class M5GtNikiHikakuShisanhyoReportTests
         Dim r = meisai.C_ZaiNikiHikakuShisanOutputMeisai.NewC_ZaiNikiHikakuShisanOutputMeisaiRow()
         r.KamokuName = "現金"
         r.ZengetsuZandaka = 500000D
-        r.Karikata = CStr(300000D)
-        r.Kashikata = CStr(120000D)
+        r.Karikata = 300000D
+        r.Kashikata = 120000D
         r.Zandaka = 680000D
         r.ZennenDogetsuZandaka = 400000D
         r.Zogengaku = 280000D

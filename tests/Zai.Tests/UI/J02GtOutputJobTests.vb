@@ -86,6 +86,17 @@ Public Class J02GtOutputJobTests
         Assert.Contains("110,000", result.Text)
     End Sub
 
+    <Theory>
+    <InlineData("mnuGtNikiHikakuShisanhyoOutput", "ZaiGtNikiHikakuShisanhyoOutputEditControl")>
+    <InlineData("mnuGtRengetsuTaishakuOutput", "ZaiGtRengetsuTaishakuOutputEditControl")>
+    <InlineData("mnuGtRengetsuSonnekiOutput", "ZaiGtRengetsuSonnekiOutputEditControl")>
+    Public Sub ComparisonAndMonthlyStatementsPrintAprilsAmounts(menuID As String, reportClass As String)
+        Dim result = Print(menuID, reportClass, "uclFromOutputMonth uclToOutputMonth")
+        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
+        Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
+        Assert.Contains("110,000", result.Text)
+    End Sub
+
     Friend Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)
         Using cmd As New SqlCommand(sql, con)
             For i As Integer = 0 To values.Length - 1
