@@ -16,6 +16,9 @@
 --   department codes, confirmation mark name, sticky note (M_ZaiFusen, FusenDeleteKbn when it has no colour), and the
 --   marks shown for deleted (çÌ) and settlement (åà, KessanKbn 1 or 2) vouchers; TanitsuUIKanriID, the row key, is the
 --   voucher's SerialNumber. Columns whose source no code shows are left out (NULL).
+-- ShohizeiTorihikiKbn, ShohizeiKingaku: the tax mark and amount the journal screen's list shows, as the screen puts them into
+--   its input area from a saved voucher (083 frmZaiSwZaimu2InputBase.11.vb): äO when a side's input kind is 1, ì‡ when 2; the
+--   tax pair of the debit side when its input kind is not 0, else the credit side's; no amount for a voucher without tax.
 SELECT T.SerialNumber AS TanitsuUIKanriID,
        T.JimushoID,
        T.NaibuID,
@@ -63,6 +66,10 @@ SELECT T.SerialNumber AS TanitsuUIKanriID,
        T.KashiKariUkeShohizei,
        T.KashiKariBaraiShohizei,
        T.Kingaku,
+       CASE WHEN T.KariInputKbn = '1' OR T.KashiInputKbn = '1' THEN N'äO'
+            WHEN T.KariInputKbn = '2' OR T.KashiInputKbn = '2' THEN N'ì‡' END AS ShohizeiTorihikiKbn,
+       CASE WHEN ISNULL(T.KariInputKbn, '0') <> '0' THEN ISNULL(T.KariKariBaraiShohizei, 0) + ISNULL(T.KariKariUkeShohizei, 0)
+            WHEN ISNULL(T.KashiInputKbn, '0') <> '0' THEN ISNULL(T.KashiKariBaraiShohizei, 0) + ISNULL(T.KashiKariUkeShohizei, 0) END AS ShohizeiKingaku,
        T.Tekiyo,
        T.KakuninMarkNaibuID,
        KM.KakuninMarkName,

@@ -1041,6 +1041,10 @@ Public Class ZaiFwConst
         ' The current fiscal year: CF balances (M_ZaiCFZaimuZandaka KiKbn "1"), month editors,
         ' and the consumption-tax form period.
         ToujitsuDenpyou = 1
+        ' The journal screens' month selector dates the current term's months by it (083
+        ' frmZaiSwShiwakeInputBase.7.vb GetGetsujiSelectorFromDate/ToDate: it gives the
+        ' calculation 1, the current year's months 1-13; any other term the next year's).
+        KESSAN_1KI = 1
         Ki1 = 1
         Fudosanchi = 1
         ' The next term (0): the widest tax-rate date (GetZeiritsuValidDate), a slip dated after
@@ -1082,7 +1086,6 @@ Public Class ZaiFwConst
         Menu = 0
         Kitsuki = 0
         Toshi = 0
-        KESSAN_1KI = 0
         Nenji = 0
         [Next] = 0
         Standard = 0

@@ -1242,6 +1242,7 @@ Namespace GrapeCity.Win.ElTabelle
                 Dim c As New TCell() With {.GridRow = kv.Value.GridRow, .GridColumn = kv.Value.GridColumn}
                 Dim ed As ICloneable = TryCast(kv.Value.Editor, ICloneable)
                 c.Caption = TryCast(kv.Value, TCell)?.Caption
+                c.Value = kv.Value.Value
                 c.Editor = If(ed Is Nothing, kv.Value.Editor, ed.Clone())
                 c.BackColor = kv.Value.BackColor : c.ForeColor = kv.Value.ForeColor : c.Lock = kv.Value.Lock
                 c.DataField = kv.Value.DataField : c.Enabled = kv.Value.Enabled
@@ -1790,11 +1791,16 @@ Namespace GrapeCity.Win.ElTabelle
             If view Is Nothing Then Return
             ClearCells()
             m_MaxMRows = view.Count
+            ' a layout that binds its cells to fields shows those fields only
+            Dim laidOut As Boolean = view.Table.Columns.Cast(Of System.Data.DataColumn)().
+                Any(Function(dc) m_Template.Cells.GetDataFieldIndex(dc.ColumnName).X >= 0)
             For i As Integer = 0 To view.Count - 1
                 For Each col As System.Data.DataColumn In view.Table.Columns
                     Dim v As Object = view(i)(col.ColumnName)
-                    ' the cell whose DataField names the column, else the cell of that name
+                    ' the cell whose DataField names the column, else the cell of that name; in a layout that
+                    ' binds fields, a column neither names is not shown (it would add a column to the layout)
                     Dim p As Point = m_Template.Cells.GetDataFieldIndex(col.ColumnName)
+                    If laidOut AndAlso p.X < 0 AndAlso Not m_Template.Cells.HasKey(col.ColumnName) Then Continue For
                     Dim cell As MCell = If(p.X >= 0, Item(i, p.X, p.Y), Item(i, col.ColumnName))
                     cell.Value = If(IsDBNull(v), Nothing, v)
                 Next

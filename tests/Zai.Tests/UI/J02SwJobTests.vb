@@ -7,9 +7,9 @@ Imports Jalnorex.Ixvorio.Zai.Sw.Data
 Imports Jalnorex.Ixvorio.Zai.Sw.DataAccess
 
 ''' <summary>
-''' The journal jobs of page 02 (仕訳入力・月次処理), each pressed on its own menu button: the daily totals (37) recounted for
-''' a typed day, the distributed-input reflection (39) posting the chosen user's pending vouchers, and the machine setting
-''' (41), whose screen no part holds.
+''' The journal jobs of page 02 (仕訳入力・月次処理), each pressed on its own menu button: the journal entry (31) of a typed
+''' voucher, the daily totals (37) recounted for a typed day, the distributed-input reflection (39) posting the chosen
+''' user's pending vouchers, and the machine setting (41), whose screen no part holds.
 ''' </summary>
 <Collection("Database")>
 Public Class J02SwJobTests
@@ -21,6 +21,85 @@ Public Class J02SwJobTests
         c.Text = text
         Dim modified = c.GetType().GetProperty("Modified")
         If modified IsNot Nothing AndAlso modified.CanWrite Then modified.SetValue(c, True)
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' 02-31: with April chosen on the month selector, a voucher typed into the input area (No. 77, 4/10, 普通預金 131 to
+    ''' 売上高 511, 120,000 at the credit side's 10% outside tax) shows its tax 12,000; 確認 (F10) puts it into the list above
+    ''' (No., accounts, amount and tax), and 伝票番号 (F11) with its number typed brings it back into the input area. Closing the
+    ''' screen saves it with its tax and leaves no client lock.
+    ''' </summary>
+    <Fact>
+    Public Sub AVoucherTypedIsListedFoundAndSavedWithItsTax()
+        Dim typedTax As String = Nothing, listed As String = Nothing, found As String = Nothing
+        Dim saved As New List(Of String)()
+        Dim locksLeft As Integer
+        Dim job As New BMenuJob(Function(f)
+                                    If TypeOf f Is Jalnorex.Ixvorio.Zai.Sw.UI.frmZaiSwDenpyoNumberSearch Then
+                                        TypeInto(f.Controls.Find("txtDenpyoNumber", True).Single(), "77")
+                                        DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
+                                        Return True
+                                    End If
+                                    Return False
+                                End Function)
+        Try
+            job.Run("mnuSwShiwakeInput", Sub(screen)
+                                             ' April, unless the screen opened on it (a month holding vouchers is chosen at the start;
+                                             ' pressing the only chosen month again would let it go).
+                                             Dim selector = screen.Controls.Find("GetsujiSelector1", True).Single()
+                                             If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then
+                                                 ClickMonth(screen.Controls.Find("Button1", True).Single())
+                                             End If
+                                             For Each typed In {({"txtDenpyoNumber", "77"}), ({"txtDenpyoDateMonth", "4"}), ({"txtDenpyoDateDay", "10"}),
+                                                                ({"uclKariKamokuCode", "131"}), ({"uclKashiKamokuCode", "511"}), ({"txtKingaku", "120000"})}
+                                                 TypeInto(screen.Controls.Find(typed(0), True).Single(), typed(1))
+                                             Next
+                                             screen.Controls.Find("uclTekiyo", True).Single().Focus()
+                                             Application.DoEvents()
+                                             typedTax = screen.Controls.Find("txtShohizeigaku", True).Single().Text
+                                             BMenuJob.Press(screen, 10)
+                                             Dim list = DirectCast(screen.Controls.Find("dgdShiwakeDenpyo", True).Single(), GrapeCity.Win.ElTabelle.MultiRowSheet)
+                                             For r As Integer = 0 To list.MaxMRows - 1
+                                                 If list(r, 4, 0).Text = "77" Then
+                                                     listed = String.Join(" ", list(r, 7, 0).Text, list(r, 12, 0).Text, list(r, 16, 0).Text, list(r, 17, 2).Text)
+                                                 End If
+                                             Next
+                                             BMenuJob.Press(screen, 11)
+                                             found = String.Join(" ", {"txtDenpyoNumber", "uclKariKamokuCode", "uclKashiKamokuCode", "txtKingaku", "txtShohizeigaku"}.
+                                                                      Select(Function(n) screen.Controls.Find(n, True).Single().Text))
+                                         End Sub)
+        Finally
+            Using con As SqlConnection = Connection.Create("Pap05DB")
+                con.Open()
+                Using cmd As New SqlCommand("SELECT DenpyoDate, KariKamokuNaibuID, KashiKamokuNaibuID, Kingaku, KashiKariUkeShohizei FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND DenpyoNumber = 77 AND Kingaku = 120000 AND DeleteKbn = 0", con)
+                    Using r = cmd.ExecuteReader()
+                        While r.Read()
+                            saved.Add(String.Format("{0:yyyy-MM-dd} {1} {2} {3:0} {4:0}", r(0), r(1), r(2), r(3), r(4)))
+                        End While
+                    End Using
+                End Using
+                locksLeft = CInt(New SqlCommand("SELECT COUNT(*) FROM T_FwkExclusion WHERE JimushoID = '0001' AND NaibuID = 1 AND DetailesFuncID = 'ZaiF'", con).ExecuteScalar())
+                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND DenpyoNumber = 77 AND Kingaku = 120000")
+                J02GtOutputJobTests.Exec(con, "DELETE FROM T_ZaiShiwakeDenpyoTemp WHERE JimushoID = '0001' AND NaibuID = 1 AND DenpyoNumber = 77 AND Kingaku = 120000")
+                J02GtOutputJobTests.Exec(con, "DELETE FROM T_FwkExclusion WHERE JimushoID = '0001' AND NaibuID = 1 AND DetailesFuncID = 'ZaiF'")
+            End Using
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("12,000", typedTax)
+        Assert.Equal("131 511 120,000 12,000", listed)
+        Assert.Equal("77 131 511 120,000 12,000", found)
+        Assert.Equal({"2026-04-10 2 5 120000 12000"}, saved)
+        Assert.Equal(0, locksLeft)
+    End Sub
+
+    ''' <summary>A left click on a month of the month selector, with the pointer over it (the selector reads the pointer).</summary>
+    Private Shared Sub ClickMonth(month As Control)
+        Cursor.Position = month.PointToScreen(New System.Drawing.Point(month.Width \ 2, month.Height \ 2))
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, month.Width \ 2, month.Height \ 2, 0)
+        For Each handler As String In {"OnMouseDown", "OnMouseUp"}
+            GetType(Control).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(month, New Object() {e})
+        Next
         Application.DoEvents()
     End Sub
 
