@@ -331,8 +331,9 @@ Partial Public Class frmZaiSwShiwakeInputBase
     ''' <returns></returns>
     ''' <remarks></remarks>
     Protected Function GetGetsujiSelectorFromDate() As Date
-        ' KESSAN_1KI maps to 1 and TOUKI to 0. Any other period kind passes -1 to the gateway
-        ' unchanged. GetGetsujiSelectorToDate uses the same mapping, so keep the two alike.
+        ' The current term (KESSAN_1KI, the value of Toki and TOUKI, so the TOUKI branch is not
+        ' reached) maps to 1: the current year's months. Any other period kind passes -1, the
+        ' months after the year. GetGetsujiSelectorToDate uses the same mapping, so keep the two alike.
         Dim duruiKbn As Integer = -1
         Select Case KiKbn
             Case ZaiFwConst.KiKbn.KESSAN_1KI
