@@ -1367,6 +1367,7 @@ Namespace GrapeCity.Win.ElTabelle
                 Dim c As New TCell() With {.GridRow = kv.Value.GridRow, .GridColumn = kv.Value.GridColumn}
                 Dim ed As ICloneable = TryCast(kv.Value.Editor, ICloneable)
                 c.Caption = TryCast(kv.Value, TCell)?.Caption
+                c.Value = kv.Value.Value
                 c.Editor = If(ed Is Nothing, kv.Value.Editor, ed.Clone())
                 c.BackColor = kv.Value.BackColor : c.ForeColor = kv.Value.ForeColor : c.Lock = kv.Value.Lock
                 c.DataField = kv.Value.DataField : c.Enabled = kv.Value.Enabled
