@@ -22,7 +22,7 @@ Namespace GrapeCity.Win.ElTabelle
 
         Protected Sub New()
             MyBase.New()
-            View = New DataGridView()
+            View = New GridView()
             View.VirtualMode = True
             View.Dock = DockStyle.Fill
             View.AllowUserToAddRows = False
@@ -38,6 +38,28 @@ Namespace GrapeCity.Win.ElTabelle
             Columns = New LineCollection(Of Column)(Me, Function() GridColumnCount())
             Rows = New LineCollection(Of Row)(Me, Function() GridRowCount())
         End Sub
+
+        ''' <summary>The view: a DataGridView that tells while it binds anew (it then picks its first cell itself).</summary>
+        Private Class GridView
+            Inherits DataGridView
+            Friend Rebinding As Boolean
+            Protected Overrides Sub OnHandleCreated(e As EventArgs)
+                Rebinding = True
+                Try
+                    MyBase.OnHandleCreated(e)
+                Finally
+                    Rebinding = False
+                End Try
+            End Sub
+            Protected Overrides Sub OnBindingContextChanged(e As EventArgs)
+                Rebinding = True
+                Try
+                    MyBase.OnBindingContextChanged(e)
+                Finally
+                    Rebinding = False
+                End Try
+            End Sub
+        End Class
 
         ''' <summary>Number of rows of the view</summary>
         Protected MustOverride Function GridRowCount() As Integer
@@ -273,6 +295,8 @@ Namespace GrapeCity.Win.ElTabelle
             ' throws ArgumentOutOfRangeException when RowCount is set while it has no column
             If cols = 0 Then rws = 0
             If View.ColumnCount <> cols Then View.ColumnCount = cols
+            ' Mono's DataGridView moves a current cell out of the rows it removes to a row that may be gone too
+            If View.RowCount > rws AndAlso View.CurrentCell IsNot Nothing AndAlso View.CurrentCell.RowIndex >= rws Then View.CurrentCell = Nothing
             If View.RowCount <> rws Then View.RowCount = rws
             For i As Integer = 0 To cols - 1
                 Dim col As Column = Columns.Find(i)
@@ -316,7 +340,11 @@ Namespace GrapeCity.Win.ElTabelle
         Private Sub View_CellValueNeeded(sender As Object, e As DataGridViewCellValueEventArgs) Handles View.CellValueNeeded
             Dim c As Cell = FindCell(e.RowIndex, e.ColumnIndex)
             Dim button As Editors.ButtonEditor = TryCast(EditorAt(e.RowIndex, e.ColumnIndex), Editors.ButtonEditor)
-            If button IsNot Nothing AndAlso (c Is Nothing OrElse c.Text = "") Then e.Value = button.Caption : Return
+            If button IsNot Nothing Then
+                ' a button cell shows its caption (or the text its caller gave it)
+                e.Value = If(c IsNot Nothing AndAlso c.Text <> "", c.Text, If(button.Caption, ""))
+                Return
+            End If
             If c Is Nothing Then Return
             If TypeOf c.Editor Is Editors.CheckBoxEditor Then
                 e.Value = If(c.Value Is Nothing OrElse IsDBNull(c.Value), "", If(CBool(c.Value), "■", "□"))
@@ -396,10 +424,13 @@ Namespace GrapeCity.Win.ElTabelle
             If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then
                 Dim c As Cell = FindCell(e.RowIndex, e.ColumnIndex)
                 If c IsNot Nothing AndAlso TypeOf c.Editor Is Editors.CheckBoxEditor AndAlso IsEditable(e.RowIndex, e.ColumnIndex) Then
-                    c.Value = Not (c.Value IsNot Nothing AndAlso Not IsDBNull(c.Value) AndAlso CBool(c.Value))
+                    c.Value = Not (c.Value IsNot Nothing AndAlso Not IsDBNull(c.Value) AndAlso CStr(c.Value) <> "" AndAlso CBool(c.Value))
                     OnCellEdited(e.RowIndex, e.ColumnIndex)
+                    OnCheckChanged(e.RowIndex, e.ColumnIndex)
                 End If
-                If TypeOf EditorAt(e.RowIndex, e.ColumnIndex) Is Editors.ButtonEditor Then OnButtonClicked(e.RowIndex, e.ColumnIndex)
+                If TypeOf EditorAt(e.RowIndex, e.ColumnIndex) Is Editors.ButtonEditor AndAlso (c Is Nothing OrElse c.Enabled) Then
+                    OnButtonClicked(e.RowIndex, e.ColumnIndex)
+                End If
                 OnGridCellClick(e.RowIndex, e.ColumnIndex, False)
             End If
             OnClick(EventArgs.Empty)
@@ -411,13 +442,23 @@ Namespace GrapeCity.Win.ElTabelle
         End Sub
 
         Private Sub View_CurrentCellChanged(sender As Object, e As EventArgs) Handles View.CurrentCellChanged
-            ' the view sets its first cell itself while the grid is laid out (rows/template): not a move into a cell
-            If m_Moving OrElse m_Laying Then Return
+            ' the view sets its first cell itself while the grid is laid out (rows/template) and when it binds anew (its
+            ' handle created, its parent's binding context set: before the form's Load has run): not a move into a cell
+            If m_Moving OrElse m_Laying OrElse DirectCast(View, GridView).Rebinding Then Return
             Dim cur As DataGridViewCell = View.CurrentCell
             If cur Is Nothing Then Return
             If cur.RowIndex = m_LastRow AndAlso cur.ColumnIndex = m_LastColumn Then Return
             Dim oldRow As Integer = m_LastRow, oldColumn As Integer = m_LastColumn
-            If oldRow >= 0 AndAlso Not OnGridLeaveCell(oldRow, oldColumn, cur.RowIndex, cur.ColumnIndex) Then
+            ' while the grid tells that a cell is left, its active cell is still the one left (as the grid's own
+            ' LeaveCell handlers read it)
+            m_Leaving = oldRow >= 0
+            Dim left As Boolean
+            Try
+                left = oldRow < 0 OrElse OnGridLeaveCell(oldRow, oldColumn, cur.RowIndex, cur.ColumnIndex)
+            Finally
+                m_Leaving = False
+            End Try
+            If Not left Then
                 ' the caller cancelled leaving the cell: go back (after this event has finished)
                 Me.BeginInvoke(New Action(Sub() MoveTo(oldRow, oldColumn)))
                 Return
@@ -473,8 +514,11 @@ Namespace GrapeCity.Win.ElTabelle
 
         Protected Overridable Sub OnGridCellClick(ByVal row As Integer, ByVal column As Integer, ByVal doubleClick As Boolean)
         End Sub
-        ''' <summary>A button cell was clicked</summary>
+        ''' <summary>The button of a button cell was pressed</summary>
         Protected Overridable Sub OnButtonClicked(ByVal row As Integer, ByVal column As Integer)
+        End Sub
+        ''' <summary>The user switched a check box cell</summary>
+        Protected Overridable Sub OnCheckChanged(ByVal row As Integer, ByVal column As Integer)
         End Sub
         ''' <summary>The user dragged a column to a new width</summary>
         Protected Overridable Sub OnUserColumnResized(ByVal column As Integer, ByVal width As Integer)
@@ -537,14 +581,18 @@ Namespace GrapeCity.Win.ElTabelle
             m_LastRow = row : m_LastColumn = column
         End Sub
 
+        Private m_Leaving As Boolean
+
         Protected ReadOnly Property CurrentRow As Integer
             Get
+                If m_Leaving Then Return m_LastRow
                 Return If(View.CurrentCell Is Nothing, Math.Max(0, m_LastRow), View.CurrentCell.RowIndex)
             End Get
         End Property
 
         Protected ReadOnly Property CurrentColumn As Integer
             Get
+                If m_Leaving Then Return m_LastColumn
                 Return If(View.CurrentCell Is Nothing, Math.Max(0, m_LastColumn), View.CurrentCell.ColumnIndex)
             End Get
         End Property
@@ -1066,6 +1114,14 @@ Namespace GrapeCity.Win.ElTabelle
             If doubleClick Then RaiseEvent CellDoubleClick(Me, e) Else RaiseEvent CellClick(Me, e)
         End Sub
 
+        Protected Overrides Sub OnButtonClicked(row As Integer, column As Integer)
+            RaiseEvent CellNotify(Me, New CellNotifyEventArgs(New Position(column, row), CellNotifyEvents.ButtonClicked))
+        End Sub
+
+        Protected Overrides Sub OnCheckChanged(row As Integer, column As Integer)
+            RaiseEvent CellNotify(Me, New CellNotifyEventArgs(New Position(column, row), CellNotifyEvents.CheckedChanged))
+        End Sub
+
         Protected Overrides Function OnGridLeaveCell(row As Integer, column As Integer, newRow As Integer, newColumn As Integer) As Boolean
             Dim e As New LeaveCellEventArgs(New Position(column, row), New Position(newColumn, newRow), MoveStatus.OnChanged)
             RaiseEvent LeaveCell(Me, e)
@@ -1085,10 +1141,6 @@ Namespace GrapeCity.Win.ElTabelle
 
         Protected Overrides Sub OnGridEnteredCell(row As Integer, column As Integer)
             RaiseEvent EnteredCell(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub OnButtonClicked(row As Integer, column As Integer)
-            RaiseEvent CellNotify(Me, New CellNotifyEventArgs(New Position(column, row), CellNotifyEvents.ButtonClicked))
         End Sub
 
         Protected Overrides Sub OnCellEdited(row As Integer, column As Integer)
@@ -1866,24 +1918,60 @@ Namespace GrapeCity.Win.ElTabelle
                     view = ds.Tables(0).DefaultView
                 End If
             End If
+            ' a bound grid follows its rows: added, removed or reordered records fill it again, a record changed in
+            ' code fills its own row (one the sheet is editing keeps its edit)
+            If view IsNot m_BoundView Then
+                If m_BoundView IsNot Nothing Then RemoveHandler m_BoundView.ListChanged, AddressOf BoundView_ListChanged
+                m_BoundView = view
+                If view IsNot Nothing Then AddHandler view.ListChanged, AddressOf BoundView_ListChanged
+            End If
             If view Is Nothing Then Return
             ClearCells()
             m_MaxMRows = view.Count
             For i As Integer = 0 To view.Count - 1
-                For Each col As System.Data.DataColumn In view.Table.Columns
-                    Dim v As Object = view(i)(col.ColumnName)
-                    ' the cell whose DataField names the column, else the cell of that name
-                    Dim p As Point = m_Template.Cells.GetDataFieldIndex(col.ColumnName)
-                    Dim cell As MCell = If(p.X >= 0, Item(i, p.X, p.Y), Item(i, col.ColumnName))
-                    cell.Value = If(IsDBNull(v), Nothing, v)
-                Next
+                FillRecord(view, i)
             Next
             ApplyLayout()
+        End Sub
+
+        Private m_BoundView As System.Data.DataView
+
+        Private Sub FillRecord(ByVal view As System.Data.DataView, ByVal i As Integer)
+            ' a template that binds its cells by DataField shows those alone; one that binds none takes a cell per column
+            Dim bound As Boolean = False
+            For Each c As System.Data.DataColumn In view.Table.Columns
+                If m_Template.Cells.GetDataFieldIndex(c.ColumnName).X >= 0 Then bound = True
+            Next
+            For Each col As System.Data.DataColumn In view.Table.Columns
+                Dim v As Object = view(i)(col.ColumnName)
+                ' the cell whose DataField names the column, else the cell of that name
+                Dim p As Point = m_Template.Cells.GetDataFieldIndex(col.ColumnName)
+                If p.X < 0 AndAlso bound AndAlso Not m_Template.Cells.HasKey(col.ColumnName) Then Continue For
+                Dim cell As MCell = If(p.X >= 0, Item(i, p.X, p.Y), Item(i, col.ColumnName))
+                cell.Value = If(IsDBNull(v), Nothing, v)
+            Next
+        End Sub
+
+        Private Sub BoundView_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+            If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded OrElse e.ListChangedType = System.ComponentModel.ListChangedType.ItemDeleted OrElse
+                   e.ListChangedType = System.ComponentModel.ListChangedType.ItemMoved OrElse e.ListChangedType = System.ComponentModel.ListChangedType.Reset Then
+                FillFromSource()
+            ElseIf e.ListChangedType = System.ComponentModel.ListChangedType.ItemChanged AndAlso Not EditState AndAlso e.NewIndex >= 0 AndAlso e.NewIndex < m_MaxMRows Then
+                FillRecord(m_BoundView, e.NewIndex)
+            End If
         End Sub
 
         Protected Overrides Sub OnGridCellClick(row As Integer, column As Integer, doubleClick As Boolean)
             Dim e As New MClickEventArgs(ToMPosition(row, column))
             If doubleClick Then RaiseEvent CellDoubleClick(Me, e) Else RaiseEvent CellClick(Me, e)
+        End Sub
+
+        Protected Overrides Sub OnButtonClicked(row As Integer, column As Integer)
+            RaiseEvent CellNotify(Me, New MCellNotifyEventArgs(ToMPosition(row, column), CellNotifyEvents.ButtonClicked))
+        End Sub
+
+        Protected Overrides Sub OnCheckChanged(row As Integer, column As Integer)
+            RaiseEvent CellNotify(Me, New MCellNotifyEventArgs(ToMPosition(row, column), CellNotifyEvents.CheckedChanged))
         End Sub
 
         Protected Overrides Function OnGridLeaveCell(row As Integer, column As Integer, newRow As Integer, newColumn As Integer) As Boolean
@@ -1905,10 +1993,6 @@ Namespace GrapeCity.Win.ElTabelle
 
         Protected Overrides Sub OnGridEnteredCell(row As Integer, column As Integer)
             RaiseEvent EnteredCell(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub OnButtonClicked(row As Integer, column As Integer)
-            RaiseEvent CellNotify(Me, New MCellNotifyEventArgs(ToMPosition(row, column), CellNotifyEvents.ButtonClicked))
         End Sub
 
         Protected Overrides Sub OnCellEdited(row As Integer, column As Integer)
