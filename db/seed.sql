@@ -291,8 +291,9 @@ INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, 
 
 -- output style of the client (the output screens read row 0; every setting at its default, NULL read as 0/''; the trial
 -- balance's line spacing '0' 自動 as its style screen writes it, 058 frmZaiFw2ShisanhyoYoshikiSettei.4.vb:458-461, since
--- 063 ZaiGtHokokushikiShisanhyoOutputEdit sizes its lines by that value)
-INSERT INTO M_ZaiOutputStyle (JimushoID, NaibuID, ShKeisanUchiZeigaiPLKamokuOutputKbn, ShisanhyoPaperKbn, ShisanhyoGyokanKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 0, N'1', N'0', N'zai01', N'2026-04-01');
+-- 063 ZaiGtHokokushikiShisanhyoOutputEdit sizes its lines by that value); the budget control table on plain paper ('0' 白紙,
+-- 058 frmZaiFw2YosanKanriYoshikiSettei), since 073 frmZaiKaYosanKanriOutput lists its report by that value alone
+INSERT INTO M_ZaiOutputStyle (JimushoID, NaibuID, ShKeisanUchiZeigaiPLKamokuOutputKbn, ShisanhyoPaperKbn, ShisanhyoGyokanKbn, YosanKanriHyoPaperKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 0, N'1', N'0', N'0', N'zai01', N'2026-04-01');
 
 -- billing (invoice) kinds of the office, read by ZaiFwSeikyuKbnLogic: ControlKbn 0 plain, 2 transitional measure
 -- (the logic takes the transitional period from the ControlKbn 2/3 rows, so one is needed); no use outside the period

@@ -1,4 +1,4 @@
-Imports Jalnorex.Ixvorio.Framework.UI
+﻿Imports Jalnorex.Ixvorio.Framework.UI
 
 Namespace Jalnorex.Ixvorio.Framework.Report.Engine
 
@@ -394,9 +394,10 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
 
         ''' <summary>
         ''' 帳票グループコードの帳票一覧を読み、シートに並べる。
-        ''' 帳票名は帳票定義体名、部数は「その他1」に1部、他の部数の列は0。
+        ''' 帳票名は帳票定義体名、部数は「その他1」に1部、他の部数の列は0。読んだグループは GroupCode になります。
         ''' </summary>
         Public Sub GetReportList(ByVal groupCode As String())
+            Me.GroupCode = groupCode
             Dim codes As New ArrayList()
             If groupCode IsNot Nothing Then
                 codes.AddRange(groupCode)
