@@ -1231,6 +1231,13 @@ SELECT K.JimushoID, K.NaibuID, 5, CASE WHEN K.KamokuCode < 300 THEN 1 WHEN K.Kam
 INSERT INTO V_ZaiChohyoOrderEx (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, GyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, UchiwakeHyodai, OutputKbn, GokeiShiyoKbn, GokeiCode, GokeiCodeChar, GokeiName, GokeiHyojiName, GokeiYosoKbn, GokeiKariKashiKbn, GokeiBSPLKbn)
 SELECT G.JimushoID, G.NaibuID, 5, 2, 400, 0, N'0', N'P', N'0', N'0', N'0', N'0', N'0', N'0', 1, N'0', 0, 0, 0, N'2', N'1', G.GokeiNaibuID, N'', N'', G.ShiyoKbn, G.GokeiCode, G.GokeiCodeChar, G.GokeiName, G.HyojiName, G.YosoKbn, G.KariKashiKbn, G.BSPLKbn
   FROM M_ZaiGokeiKamoku AS G WHERE G.JimushoID = N'0001' AND G.NaibuID = 1 AND G.GokeiNaibuID = 18;
+-- the lines of the statements' profit-and-loss breakdown (report number 1, table HyoKbn 3 損益計算書内訳表(当期)): one
+-- line per profit-and-loss account in code order, used by departments as the account is (KamokuBumonShiyoKbn); the
+-- department income statement (087 ZaiBmSonnekiOutputCreateLogic) prints these lines only, as the budget control table
+-- does (002 ZaiKaVChohyoOrderExDac, with its output style's income-statement choice)
+INSERT INTO V_ZaiChohyoOrderEx (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, GyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, UchiwakeHyodai, OutputKbn, KamokuShiyoKbn, KamokuCode, KamokuCodeChar, KamokuName, KamokuHyojiName, KamokuYosoKbn, KamokuKariKashiKbn, KamokuBSPLKbn, KamokuBumonShiyoKbn)
+SELECT K.JimushoID, K.NaibuID, 1, 3, K.KamokuCode, 0, N'0', N'P', N'0', N'0', N'0', N'0', N'0', N'0', 1, N'0', 0, 0, 0, N'0', N'0', K.KamokuNaibuID, N'', N'', K.ShiyoKbn, K.KamokuCode, K.KamokuCodeChar, K.KamokuName, K.HyojiName, K.YosoKbn, K.KariKashiKbn, K.BSPLKbn, K.BumonShiyoKbn
+  FROM M_ZaiKanjoKamoku AS K WHERE K.JimushoID = N'0001' AND K.NaibuID = 1 AND K.BSPLKbn = N'P';
 -- the client's ten confirmation marks, unnamed: a new client has them (the mark screen, 003 frmZaiMsKakuninMarkInput
 -- GetData, names the rows it loaded; the journal screens' mark list skips the unnamed ones)
 INSERT INTO M_ZaiKakuninMark (JimushoID, NaibuID, KakuninMarkName, KakuninMarkNaibuID, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'', 1, N'zai01', N'2026-04-01');

@@ -5,7 +5,8 @@ Imports Jalnorex.Ixvorio.Zai.Bm.Data
 
 ''' <summary>
 ''' 部門別損益計算書（発生額）の1ページ分の帳票。ZaiBmSonnekiOutputEditControl が ShutsuKingaku 3 以外の
-''' ときに HairetsuNumber 番目のヘッダ（6部門の名前）と明細を渡す。
+''' ときに HairetsuNumber 番目のヘッダ（6部門の名前）と明細を渡す。部門の金額は明細の RuikeiKingaku 列（発生のときは
+''' 発生額、累計のときは残高。HasseiKingaku 列は発生と累計の両方を出すときだけ埋まる）。
 ''' </summary>
 <ClassVersion("1.0.0")>
 Public Class ZaiBmSonnekiOutputEdit
@@ -21,17 +22,17 @@ Public Class ZaiBmSonnekiOutputEdit
         Me.lblTitle.Width = 10.8!
         SetTitle("部門別損益計算書")
         AddColumn("KamokuName", "科目", "KamokuName", 1.6!, "")
-        AddColumn("HasseiKingaku1", "部門1", "HasseiKingaku1", 1.0!, "#,##0")
+        AddColumn("RuikeiKingaku1", "部門1", "RuikeiKingaku1", 1.0!, "#,##0")
         AddColumn("Koseihi1", "構成比(%)", "Koseihi1", 0.5!, "#,##0.0")
-        AddColumn("HasseiKingaku2", "部門2", "HasseiKingaku2", 1.0!, "#,##0")
+        AddColumn("RuikeiKingaku2", "部門2", "RuikeiKingaku2", 1.0!, "#,##0")
         AddColumn("Koseihi2", "構成比(%)", "Koseihi2", 0.5!, "#,##0.0")
-        AddColumn("HasseiKingaku3", "部門3", "HasseiKingaku3", 1.0!, "#,##0")
+        AddColumn("RuikeiKingaku3", "部門3", "RuikeiKingaku3", 1.0!, "#,##0")
         AddColumn("Koseihi3", "構成比(%)", "Koseihi3", 0.5!, "#,##0.0")
-        AddColumn("HasseiKingaku4", "部門4", "HasseiKingaku4", 1.0!, "#,##0")
+        AddColumn("RuikeiKingaku4", "部門4", "RuikeiKingaku4", 1.0!, "#,##0")
         AddColumn("Koseihi4", "構成比(%)", "Koseihi4", 0.5!, "#,##0.0")
-        AddColumn("HasseiKingaku5", "部門5", "HasseiKingaku5", 1.0!, "#,##0")
+        AddColumn("RuikeiKingaku5", "部門5", "RuikeiKingaku5", 1.0!, "#,##0")
         AddColumn("Koseihi5", "構成比(%)", "Koseihi5", 0.5!, "#,##0.0")
-        AddColumn("HasseiKingaku6", "部門6", "HasseiKingaku6", 1.0!, "#,##0")
+        AddColumn("RuikeiKingaku6", "部門6", "RuikeiKingaku6", 1.0!, "#,##0")
         AddColumn("Koseihi6", "構成比(%)", "Koseihi6", 0.5!, "#,##0.0")
     End Sub
 
@@ -42,7 +43,7 @@ Public Class ZaiBmSonnekiOutputEdit
         AddHeaderText("txtKikan", WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD")) & "　（単位：" & Convert.ToString(header("Tanni")) & "）")
         ' 部門の列の見出しはヘッダの各部門の名前
         For i As Integer = 1 To 6
-            SetColumnCaption("HasseiKingaku" & i, Convert.ToString(header("BumonName" & i)))
+            SetColumnCaption("RuikeiKingaku" & i, Convert.ToString(header("BumonName" & i)))
         Next
         Me.DataSource = customInfo.SonnekiOutputMeisaiDs(customInfo.HairetsuNumber).Tables(0)
     End Sub

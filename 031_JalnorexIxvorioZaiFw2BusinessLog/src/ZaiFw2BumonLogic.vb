@@ -32,7 +32,8 @@ Public Class ZaiFw2BumonLogic
     ''' <summary>
     ''' 指定した部門の人数・面積（M_ZaiBumonNinzuMenseki）。人数・面積は最下位（部門レベル "0"）の部門にだけ
     ''' 入力されるため、配下を持つ部門は配下の最下位部門の値を設定区分・月ごとに合計した行を、その部門の
-    ''' 部門内部IDで返す。登録されていない部門、重ねて指定された部門は行を返さない。
+    ''' 部門内部IDで返す。人数・面積を入力していない設定区分は各月 0 の行。登録されていない部門、重ねて指定された
+    ''' 部門は行を返さない。
     ''' </summary>
     ''' <param name="userContext">ユーザーコンテキスト</param>
     ''' <param name="bumonNaibuID">部門内部IDの配列</param>
@@ -54,36 +55,52 @@ Public Class ZaiFw2BumonLogic
                 For Each row As DataRow In all.M_ZaiBumonNinzuMenseki.Select("BumonNaibuID = " & id, "SetteiKbn")
                     result.M_ZaiBumonNinzuMenseki.ImportRow(row)
                 Next
-                Continue For
-            End If
-
-            '配下の最下位部門を設定区分ごとに合計する
-            For Each child As CmmZaiKomonsakiBumonInfoData.M_CmmZaiKomonsakiBumonInfoRow In GetChildBumon(userContext, id, "0").M_CmmZaiKomonsakiBumonInfo
-                For Each row As DataRow In all.M_ZaiBumonNinzuMenseki.Select("BumonNaibuID = " & child.BumonNaibuID)
-                    Dim sums() As DataRow = result.M_ZaiBumonNinzuMenseki.Select("BumonNaibuID = " & id & " AND SetteiKbn = '" & Convert.ToString(row("SetteiKbn")).Replace("'", "''") & "'")
-                    Dim sum As DataRow
-                    If sums.Length = 0 Then
-                        sum = result.M_ZaiBumonNinzuMenseki.NewRow()
-                        sum("JimushoID") = row("JimushoID")
-                        sum("NaibuID") = row("NaibuID")
-                        sum("BumonNaibuID") = id
-                        sum("SetteiKbn") = row("SetteiKbn")
-                        sum("BumonLevel") = found(0)("BumonLevel")
-                        sum("KyotsuhiBumon") = found(0)("KyotsuhiBumon")
-                        result.M_ZaiBumonNinzuMenseki.Rows.Add(sum)
-                    Else
-                        sum = sums(0)
-                    End If
-                    For tsuki As Integer = 1 To 13
-                        Dim col As String = "Tsuki" & tsuki
-                        If row.IsNull(col) Then Continue For
-                        If sum.IsNull(col) Then
-                            sum(col) = row(col)
+            Else
+                '配下の最下位部門を設定区分ごとに合計する
+                For Each child As CmmZaiKomonsakiBumonInfoData.M_CmmZaiKomonsakiBumonInfoRow In GetChildBumon(userContext, id, "0").M_CmmZaiKomonsakiBumonInfo
+                    For Each row As DataRow In all.M_ZaiBumonNinzuMenseki.Select("BumonNaibuID = " & child.BumonNaibuID)
+                        Dim sums() As DataRow = result.M_ZaiBumonNinzuMenseki.Select("BumonNaibuID = " & id & " AND SetteiKbn = '" & Convert.ToString(row("SetteiKbn")).Replace("'", "''") & "'")
+                        Dim sum As DataRow
+                        If sums.Length = 0 Then
+                            sum = result.M_ZaiBumonNinzuMenseki.NewRow()
+                            sum("JimushoID") = row("JimushoID")
+                            sum("NaibuID") = row("NaibuID")
+                            sum("BumonNaibuID") = id
+                            sum("SetteiKbn") = row("SetteiKbn")
+                            sum("BumonLevel") = found(0)("BumonLevel")
+                            sum("KyotsuhiBumon") = found(0)("KyotsuhiBumon")
+                            result.M_ZaiBumonNinzuMenseki.Rows.Add(sum)
                         Else
-                            sum(col) = CInt(sum(col)) + CInt(row(col))
+                            sum = sums(0)
                         End If
+                        For tsuki As Integer = 1 To 13
+                            Dim col As String = "Tsuki" & tsuki
+                            If row.IsNull(col) Then Continue For
+                            If sum.IsNull(col) Then
+                                sum(col) = row(col)
+                            Else
+                                sum(col) = CDec(sum(col)) + CDec(row(col))
+                            End If
+                        Next
                     Next
                 Next
+            End If
+
+            ' 人数・面積を入力していない設定区分（1 営業人数、2 製造人数、3 面積）は、人数・面積の入力画面が
+            ' 部門ごとに作るのと同じく、各月 0 の行にする
+            For Each settei As String In New String() {"1", "2", "3"}
+                If result.M_ZaiBumonNinzuMenseki.Select("BumonNaibuID = " & id & " AND SetteiKbn = '" & settei & "'").Length > 0 Then Continue For
+                Dim zero As DataRow = result.M_ZaiBumonNinzuMenseki.NewRow()
+                zero("JimushoID") = found(0)("JimushoID")
+                zero("NaibuID") = found(0)("NaibuID")
+                zero("BumonNaibuID") = id
+                zero("SetteiKbn") = settei
+                zero("BumonLevel") = found(0)("BumonLevel")
+                zero("KyotsuhiBumon") = found(0)("KyotsuhiBumon")
+                For tsuki As Integer = 1 To 13
+                    zero("Tsuki" & tsuki) = 0D
+                Next
+                result.M_ZaiBumonNinzuMenseki.Rows.Add(zero)
             Next
         Next
 

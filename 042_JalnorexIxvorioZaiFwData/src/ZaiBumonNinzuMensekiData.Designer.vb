@@ -565,7 +565,7 @@ Partial Public Class ZaiBumonNinzuMensekiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiBumonNinzuMensekiRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal Tsuki13 As Integer, ByVal BumonNaibuID As Integer, ByVal SetteiKbn As String, ByVal Tsuki1 As Integer, ByVal Tsuki2 As Integer, ByVal Tsuki3 As Integer, ByVal Tsuki4 As Integer, ByVal Tsuki5 As Integer, ByVal Tsuki6 As Integer, ByVal Tsuki7 As Integer, ByVal Tsuki8 As Integer, ByVal Tsuki9 As Integer, ByVal Tsuki10 As Integer, ByVal Tsuki11 As Integer, ByVal Tsuki12 As Integer, ByVal BumonLevel As String, ByVal KyotsuhiBumon As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiBumonNinzuMensekiRow
+        Public Overloads Function AddM_ZaiBumonNinzuMensekiRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal Tsuki13 As Decimal, ByVal BumonNaibuID As Integer, ByVal SetteiKbn As String, ByVal Tsuki1 As Decimal, ByVal Tsuki2 As Decimal, ByVal Tsuki3 As Decimal, ByVal Tsuki4 As Decimal, ByVal Tsuki5 As Decimal, ByVal Tsuki6 As Decimal, ByVal Tsuki7 As Decimal, ByVal Tsuki8 As Decimal, ByVal Tsuki9 As Decimal, ByVal Tsuki10 As Decimal, ByVal Tsuki11 As Decimal, ByVal Tsuki12 As Decimal, ByVal BumonLevel As String, ByVal KyotsuhiBumon As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiBumonNinzuMensekiRow
             Dim rowM_ZaiBumonNinzuMensekiRow As M_ZaiBumonNinzuMensekiRow = CType(Me.NewRow,M_ZaiBumonNinzuMensekiRow)
             Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, Tsuki13, BumonNaibuID, SetteiKbn, Tsuki1, Tsuki2, Tsuki3, Tsuki4, Tsuki5, Tsuki6, Tsuki7, Tsuki8, Tsuki9, Tsuki10, Tsuki11, Tsuki12, BumonLevel, KyotsuhiBumon, RowVersion, LastUpdateUserID, LastUpdateTime}
             rowM_ZaiBumonNinzuMensekiRow.ItemArray = columnValuesArray
@@ -627,35 +627,35 @@ Partial Public Class ZaiBumonNinzuMensekiData
             MyBase.Columns.Add(Me.columnJimushoID)
             Me.columnNaibuID = New Global.System.Data.DataColumn("NaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNaibuID)
-            Me.columnTsuki13 = New Global.System.Data.DataColumn("Tsuki13", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTsuki13 = New Global.System.Data.DataColumn("Tsuki13", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsuki13)
             Me.columnBumonNaibuID = New Global.System.Data.DataColumn("BumonNaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBumonNaibuID)
             Me.columnSetteiKbn = New Global.System.Data.DataColumn("SetteiKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSetteiKbn)
-            Me.columnTsuki1 = New Global.System.Data.DataColumn("Tsuki1", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTsuki1 = New Global.System.Data.DataColumn("Tsuki1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsuki1)
-            Me.columnTsuki2 = New Global.System.Data.DataColumn("Tsuki2", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTsuki2 = New Global.System.Data.DataColumn("Tsuki2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsuki2)
-            Me.columnTsuki3 = New Global.System.Data.DataColumn("Tsuki3", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTsuki3 = New Global.System.Data.DataColumn("Tsuki3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsuki3)
-            Me.columnTsuki4 = New Global.System.Data.DataColumn("Tsuki4", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTsuki4 = New Global.System.Data.DataColumn("Tsuki4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsuki4)
-            Me.columnTsuki5 = New Global.System.Data.DataColumn("Tsuki5", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTsuki5 = New Global.System.Data.DataColumn("Tsuki5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsuki5)
-            Me.columnTsuki6 = New Global.System.Data.DataColumn("Tsuki6", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTsuki6 = New Global.System.Data.DataColumn("Tsuki6", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsuki6)
-            Me.columnTsuki7 = New Global.System.Data.DataColumn("Tsuki7", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTsuki7 = New Global.System.Data.DataColumn("Tsuki7", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsuki7)
-            Me.columnTsuki8 = New Global.System.Data.DataColumn("Tsuki8", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTsuki8 = New Global.System.Data.DataColumn("Tsuki8", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsuki8)
-            Me.columnTsuki9 = New Global.System.Data.DataColumn("Tsuki9", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTsuki9 = New Global.System.Data.DataColumn("Tsuki9", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsuki9)
-            Me.columnTsuki10 = New Global.System.Data.DataColumn("Tsuki10", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTsuki10 = New Global.System.Data.DataColumn("Tsuki10", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsuki10)
-            Me.columnTsuki11 = New Global.System.Data.DataColumn("Tsuki11", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTsuki11 = New Global.System.Data.DataColumn("Tsuki11", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsuki11)
-            Me.columnTsuki12 = New Global.System.Data.DataColumn("Tsuki12", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTsuki12 = New Global.System.Data.DataColumn("Tsuki12", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTsuki12)
             Me.columnBumonLevel = New Global.System.Data.DataColumn("BumonLevel", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBumonLevel)
@@ -863,10 +863,10 @@ Partial Public Class ZaiBumonNinzuMensekiData
             End Set
         End Property
         
-        Public Property Tsuki13() As Integer
+        Public Property Tsuki13() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki13Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki13Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiBumonNinzuMenseki' にある列 'Tsuki13' の値は DBNull です。", e)
                 End Try
@@ -927,10 +927,10 @@ Partial Public Class ZaiBumonNinzuMensekiData
             End Set
         End Property
         
-        Public Property Tsuki1() As Integer
+        Public Property Tsuki1() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki1Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiBumonNinzuMenseki' にある列 'Tsuki1' の値は DBNull です。", e)
                 End Try
@@ -951,10 +951,10 @@ Partial Public Class ZaiBumonNinzuMensekiData
             End Set
         End Property
         
-        Public Property Tsuki2() As Integer
+        Public Property Tsuki2() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki2Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki2Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiBumonNinzuMenseki' にある列 'Tsuki2' の値は DBNull です。", e)
                 End Try
@@ -975,10 +975,10 @@ Partial Public Class ZaiBumonNinzuMensekiData
             End Set
         End Property
         
-        Public Property Tsuki3() As Integer
+        Public Property Tsuki3() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki3Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki3Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiBumonNinzuMenseki' にある列 'Tsuki3' の値は DBNull です。", e)
                 End Try
@@ -999,10 +999,10 @@ Partial Public Class ZaiBumonNinzuMensekiData
             End Set
         End Property
         
-        Public Property Tsuki4() As Integer
+        Public Property Tsuki4() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki4Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki4Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiBumonNinzuMenseki' にある列 'Tsuki4' の値は DBNull です。", e)
                 End Try
@@ -1023,10 +1023,10 @@ Partial Public Class ZaiBumonNinzuMensekiData
             End Set
         End Property
         
-        Public Property Tsuki5() As Integer
+        Public Property Tsuki5() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki5Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki5Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiBumonNinzuMenseki' にある列 'Tsuki5' の値は DBNull です。", e)
                 End Try
@@ -1047,10 +1047,10 @@ Partial Public Class ZaiBumonNinzuMensekiData
             End Set
         End Property
         
-        Public Property Tsuki6() As Integer
+        Public Property Tsuki6() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki6Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki6Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiBumonNinzuMenseki' にある列 'Tsuki6' の値は DBNull です。", e)
                 End Try
@@ -1071,10 +1071,10 @@ Partial Public Class ZaiBumonNinzuMensekiData
             End Set
         End Property
         
-        Public Property Tsuki7() As Integer
+        Public Property Tsuki7() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki7Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki7Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiBumonNinzuMenseki' にある列 'Tsuki7' の値は DBNull です。", e)
                 End Try
@@ -1095,10 +1095,10 @@ Partial Public Class ZaiBumonNinzuMensekiData
             End Set
         End Property
         
-        Public Property Tsuki8() As Integer
+        Public Property Tsuki8() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki8Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki8Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiBumonNinzuMenseki' にある列 'Tsuki8' の値は DBNull です。", e)
                 End Try
@@ -1119,10 +1119,10 @@ Partial Public Class ZaiBumonNinzuMensekiData
             End Set
         End Property
         
-        Public Property Tsuki9() As Integer
+        Public Property Tsuki9() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki9Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki9Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiBumonNinzuMenseki' にある列 'Tsuki9' の値は DBNull です。", e)
                 End Try
@@ -1143,10 +1143,10 @@ Partial Public Class ZaiBumonNinzuMensekiData
             End Set
         End Property
         
-        Public Property Tsuki10() As Integer
+        Public Property Tsuki10() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki10Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki10Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiBumonNinzuMenseki' にある列 'Tsuki10' の値は DBNull です。", e)
                 End Try
@@ -1167,10 +1167,10 @@ Partial Public Class ZaiBumonNinzuMensekiData
             End Set
         End Property
         
-        Public Property Tsuki11() As Integer
+        Public Property Tsuki11() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki11Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki11Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiBumonNinzuMenseki' にある列 'Tsuki11' の値は DBNull です。", e)
                 End Try
@@ -1191,10 +1191,10 @@ Partial Public Class ZaiBumonNinzuMensekiData
             End Set
         End Property
         
-        Public Property Tsuki12() As Integer
+        Public Property Tsuki12() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki12Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableM_ZaiBumonNinzuMenseki.Tsuki12Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiBumonNinzuMenseki' にある列 'Tsuki12' の値は DBNull です。", e)
                 End Try

@@ -1,4 +1,4 @@
-﻿Imports Jalnorex.Ixvorio.Framework.UI
+Imports Jalnorex.Ixvorio.Framework.UI
 
 Namespace Jalnorex.Ixvorio.Framework.Report.Engine
 
