@@ -164,7 +164,11 @@ Partial Public Class frmZaiFtSharedImport
     Private Function CallShohizeiKbnDefault(ByVal dsShiwake As ZaiShiwakeDenpyoData) As ZaiFw2ShiwakeShohizeiKbnDefaultSetteiOutputData
 
         ' 仕訳電票データをセット
-        '   仕訳消費税区分初期設定用にセットする
+        '   仕訳消費税区分初期設定用にセットする(初回に、仕訳入力の顧問先・課税区分・基本情報で作る)
+        If Me.shohizeiDefaultData Is Nothing Then
+            Me.shohizeiDefaultData = New ZaiFw2ShiwakeShohizeiKbnDefaultSetteiInputData With {
+                .KomonsakiInfoDs = CmmKomonsakiInfo, .KazeiKbnDs = KazeiKbn, .KazeiKbnSetteiDs = KazeiKbnSetteiData, .BasicInfoDs = BasicInfoData}
+        End If
         Me.shohizeiDefaultData.CShiwakeDs = dsShiwake
 
         Dim logicGW = New Fw.UI.ServiceGateway.ZaiFwShohizeiKbnLogicGW()

@@ -388,6 +388,11 @@ Namespace GrapeCity.Win.ElTabelle
             Dim cur As DataGridViewCell = View.CurrentCell
             If cur Is Nothing Then Return
             If cur.RowIndex = m_LastRow AndAlso cur.ColumnIndex = m_LastColumn Then Return
+            ' nor is the first cell the view takes when its window is made, before the grid has had the focus
+            If m_LastRow < 0 AndAlso Not ContainsFocus Then
+                m_LastRow = cur.RowIndex : m_LastColumn = cur.ColumnIndex
+                Return
+            End If
             Dim oldRow As Integer = m_LastRow, oldColumn As Integer = m_LastColumn
             ' while the grid tells that a cell is left, its active cell is still the one left (as the grid's own
             ' LeaveCell handlers read it)

@@ -642,10 +642,14 @@ Namespace GrapeCity.Win.Input
                 End If
             End Set
         End Property
-        ''' <summary>選択項目(項目の型で返します。項目でない選択は Nothing)</summary>
+        ''' <summary>選択項目(項目の型で返します。データ元の行は、その表示文字と ValueMember の値の項目。それ以外の選択は Nothing)</summary>
         <System.ComponentModel.Browsable(False), System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Hidden)>
         Public Shadows Property SelectedItem As ListItem
             Get
+                If Me.DataSource IsNot Nothing AndAlso MyBase.SelectedItem IsNot Nothing AndAlso Not TypeOf MyBase.SelectedItem Is ListItem Then
+                    Return New ListItem() With {.Text = Me.GetItemText(MyBase.SelectedItem), .Content = .Text,
+                        .Value = If(String.IsNullOrEmpty(Me.ValueMember), MyBase.SelectedItem, Me.SelectedValue)}
+                End If
                 Return TryCast(MyBase.SelectedItem, ListItem)
             End Get
             Set(value As ListItem)
