@@ -123,7 +123,7 @@ Partial Public Class frmZaiFtMappingBankFileInput
 
                         ' An unknown or blank billing code falls back to a new ZaiFwSeikyuKbnData.
                         ' This lets ControlKbn be read without a null check.
-                        Dim keiyakuKbnColInfo = seikyuKbnData.FirstOrDefault(Function(o) o.Code = CStr(GetMCell(CellName.SeikyuKbn, rowIndex).Value))
+                        Dim keiyakuKbnColInfo = seikyuKbnData.FirstOrDefault(Function(o) CStr(o.Code) = CStr(GetMCell(CellName.SeikyuKbn, rowIndex).Value))
                         Dim keiyakuKbnCol = If(keiyakuKbnColInfo Is Nothing, New ZaiFwSeikyuKbnData, keiyakuKbnColInfo)
 
                         ' Key8_3 is editable only for a billing category whose ControlKbn is "1".
@@ -182,7 +182,7 @@ Partial Public Class frmZaiFtMappingBankFileInput
                         End If
                     Else
                         Dim rowIndex As Integer = dgdKamokuMapping.ActiveMRowIndex
-                        Dim keiyakuKbnColInfo = seikyuKbnData.FirstOrDefault(Function(o) o.Code = CStr(GetMCell(CellName.SeikyuKbn, rowIndex).Value))
+                        Dim keiyakuKbnColInfo = seikyuKbnData.FirstOrDefault(Function(o) CStr(o.Code) = CStr(GetMCell(CellName.SeikyuKbn, rowIndex).Value))
                         Dim keiyakuKbnCol = If(keiyakuKbnColInfo Is Nothing, New ZaiFwSeikyuKbnData, keiyakuKbnColInfo)
                         ' The last stop for forward navigation depends on the active row's billing
                         ' category. When ControlKbn is "1", the Tokurei cell of the last row is
