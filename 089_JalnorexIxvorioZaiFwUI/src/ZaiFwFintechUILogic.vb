@@ -127,7 +127,8 @@ Public Class ZaiFwFintechUILogic
         ' オンラインログインデータを取得 
         Me.GethirobaData(userContext)
 
-        Dim uri As String = "https://ai.service.example/api/AiConnectApi/"
+        ' The AI-OCR service's address is the AiConnectApiUrl setting (as the fintech service's is FinTechApiUrl).
+        Dim uri As String = RegUtil.GetSettingString("AiConnectApiUrl", "SystemInfo")
         Dim Url As String = uri + "Epap/GetAtypicalBannerUrl?UserID={0}&Password={1}"
         Url = String.Format(Url, HttpUtility.UrlEncode(hirobaData.HirobaUserID), HttpUtility.UrlEncode(hirobaData.HirobaPassword))
 

@@ -4,9 +4,11 @@
 // - HEAD/GET "/": the site answers (the menu's reachability check).
 // - "web/<site>/<menu>/<item>": the page a web-menu setting points at (a plain page naming the item).
 // - "zaim/setting/epap?token=": the bank-link setting page the menu opens in the browser (no contract).
+// - "api/AiConnectApi/Epap/GetAtypicalBannerUrl" (the AiConnectApiUrl setting): the free-format AI-OCR page of a known
+//   user whose account a test's own call has given a contract (its web-menu page here); refused otherwise.
 // - "api/fintechapi/common/getlogin": checks the user ID and password against the accounts given on the command line.
 // - "api/fintechapi/common/getfintechinfo", "getgroupinfobyuserid": a known user belongs to no fintech group and holds
-//   neither the receipt nor the bank contract (this stand-in grants no contract).
+//   neither the receipt nor the bank contract, unless a test's own call has given them (test/contract below).
 // - "api/fintechapi/common/getthumbnail", "getfullimage": the uploaded image is sent back as it came (no scaling).
 // - "api/fintechapi/invoice/getregistratednumberlist": each registration number is checked for its form (T, 13 digits,
 //   check digit); the stand-in holds no registry, so a well-formed number is answered "not found".
@@ -52,6 +54,8 @@ namespace FintechApiStandIn
                     Json(context, work.Control(path.Substring(5).ToLowerInvariant(), body));
                 else if (path.StartsWith(ApiRoot, StringComparison.OrdinalIgnoreCase))
                     HandleApi(context, path.Substring(ApiRoot.Length).ToLowerInvariant(), body);
+                else if (path.Equals("api/aiconnectapi/epap/getatypicalbannerurl", StringComparison.OrdinalIgnoreCase))
+                    FreeFormat(context);
                 else if (path.Length == 0)
                     Html(context, "Fintech service stand-in", "This local server stands in for the fintech web service.");
                 else if (path.StartsWith("web/", StringComparison.OrdinalIgnoreCase))
@@ -164,6 +168,17 @@ namespace FintechApiStandIn
                 case "accounting/getshiwakeimages": refused["images"] = new JsonObject(); break;
             }
             Json(context, refused);
+        }
+
+        /// <summary>The free-format AI-OCR page of a known user with a contract (its web-menu page here), else refused.</summary>
+        void FreeFormat(HttpListenerContext context)
+        {
+            string user = context.Request.QueryString["UserID"] ?? "";
+            bool known = accounts.TryGetValue(user, out var password) && password == (context.Request.QueryString["Password"] ?? "");
+            var r = known && work.ContractOf(user) != null ? Result("00", "") : Result("99", "フリーフォーマットAI-OCRの契約がありません。");
+            if ((string)r["ReturnCode"] == "00")
+                r["Url"] = context.Request.Url.GetLeftPart(UriPartial.Authority) + "/web/Fintech/FreeFormat/" + Uri.EscapeDataString(user);
+            Json(context, r);
         }
 
         static bool IsPaidService(string op)
