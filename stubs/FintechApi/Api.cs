@@ -149,6 +149,8 @@ namespace FintechApiStandIn
             if (!IsPaidService(op)) { Status(context, 404); return; }
             string group = (string)(input?["GroupID"] ?? input?["CorpGroupID"]) ?? q["groupID"] ?? "";
             string account = (string)(input?["UserID"] ?? input?["JalnorexID"]) ?? q["userID"] ?? "";
+            // a GET request's query is its input
+            input ??= new JsonObject(q.AllKeys.Where(k => k != null).Select(k => KeyValuePair.Create(k, (JsonNode)q[k])));
             JsonObject done = work.Serve(op, group, account, input);
             if (done != null) { Json(context, done); return; }
             var refused = Result("99", group.Length == 0

@@ -1806,7 +1806,7 @@ Namespace GrapeCity.Win.ElTabelle
                 End If
             End If
             ' a bound grid follows its rows: added, removed or reordered records fill it again, a record changed in
-            ' code fills its own row (one the sheet is editing keeps its edit)
+            ' code fills its own row once the change is over (one the sheet is editing then keeps its edit)
             If view IsNot m_BoundView Then
                 If m_BoundView IsNot Nothing Then RemoveHandler m_BoundView.ListChanged, AddressOf BoundView_ListChanged
                 m_BoundView = view
@@ -1837,8 +1837,12 @@ Namespace GrapeCity.Win.ElTabelle
             If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded OrElse e.ListChangedType = System.ComponentModel.ListChangedType.ItemDeleted OrElse
                    e.ListChangedType = System.ComponentModel.ListChangedType.ItemMoved OrElse e.ListChangedType = System.ComponentModel.ListChangedType.Reset Then
                 FillFromSource()
-            ElseIf e.ListChangedType = System.ComponentModel.ListChangedType.ItemChanged AndAlso Not EditState AndAlso e.NewIndex >= 0 AndAlso e.NewIndex < m_MaxMRows Then
-                FillRecord(m_BoundView, e.NewIndex)
+            ElseIf e.ListChangedType = System.ComponentModel.ListChangedType.ItemChanged AndAlso Me.IsHandleCreated Then
+                ' once the change is over (a caller writing a row's cells back one by one keeps the ones not written yet)
+                Dim view As System.Data.DataView = m_BoundView, index As Integer = e.NewIndex
+                Me.BeginInvoke(New Action(Sub()
+                                              If view Is m_BoundView AndAlso Not EditState AndAlso index >= 0 AndAlso index < m_MaxMRows AndAlso index < view.Count Then FillRecord(view, index)
+                                          End Sub))
             End If
         End Sub
 

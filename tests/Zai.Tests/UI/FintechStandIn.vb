@@ -3,7 +3,7 @@ Imports System.Text
 
 ''' <summary>
 ''' A test's own calls to the fintech service stand-in (stubs/FintechApi, test/*): the seeded online account gets a group
-''' holding the contracts a job's screen asks the service for, or records in that group's smart-service storage, for
+''' holding the contracts a job's screen asks the service for, or records in that group's smart-service storage or bank link, for
 ''' the test's run only; every contract and record is taken away again at the end.
 ''' </summary>
 Friend NotInheritable Class FintechStandIn
@@ -25,6 +25,11 @@ Friend NotInheritable Class FintechStandIn
     Friend Shared Sub Store(serviceType As String, dataClass As String, payment As String, csv As String)
         Post("storage", Newtonsoft.Json.JsonConvert.SerializeObject(New Dictionary(Of String, String) From {
             {"User", User}, {"ServiceType", serviceType}, {"DataClass", dataClass}, {"Payment", payment}, {"Csv", csv}}))
+    End Sub
+
+    ''' <summary>Puts records of the bank link ("date,account,mode,category,genre,place,amount" lines) in the account's group.</summary>
+    Friend Shared Sub Zaim(csv As String)
+        Post("zaim", Newtonsoft.Json.JsonConvert.SerializeObject(New Dictionary(Of String, String) From {{"User", User}, {"Csv", csv}}))
     End Sub
 
     Private Shared Sub Post(operation As String, json As String)
