@@ -782,10 +782,13 @@ Public Class ZaiFwConst
         ' Names the reports pass for these four colour categories: no category (Kara gets
         ' no colours at all), trial balances, analysis sheets, management sheets (budget,
         ' departments, projects, cash flow, sub-ledgers, special) and slips.
-        None = -1
         Non = -1
         Kara = -1
         Gt = 0
+        ' The report-style trial balance (063 ZaiGtHokokushikiShisanhyoOutputEdit) names it, and its detail
+        ' subreports (SubL/SubR, default category) take their colours from it, so it is the trial balances'
+        ' category of its siblings (Kanjoshiki, Y), not "no category".
+        None = 0
         Kanjoshiki = 0
         Chohyo = 0
         Form0301 = 0
@@ -1056,6 +1059,9 @@ Public Class ZaiFwConst
         ' The month editors of the Hj totals: 翌期 (Chokugo, Jigyou) against 当期 (Tsuki).
         Chokugo = 0
         Jigyou = 0
+        ' The period the journal screens' month selector reads its dates in (083 frmZaiSwShiwakeInputBase
+        ' GetGetsujiSelectorFromDate passes 1 for it to GetTsukiFromDateDBLess, whose 1 is the current term).
+        KESSAN_1KI = 1
         ' The current term (1): a slip up to ToJigyoNendo, the check-period month editors and the
         ' error-check output kinds paired with Toki.
         GenKi = 1
@@ -1079,7 +1085,6 @@ Public Class ZaiFwConst
         Menu = 0
         Kitsuki = 0
         Toshi = 0
-        KESSAN_1KI = 0
         Nenji = 0
         [Next] = 0
         Standard = 0

@@ -1,0 +1,192 @@
+Imports System.Data.SqlClient
+Imports Jalnorex.Ixvorio.Framework.DataAccess
+Imports Jalnorex.Ixvorio.Framework.UI
+Imports Jalnorex.Ixvorio.Zai.Fw.UI
+
+''' <summary>
+''' What every screen shows its user, through a screen the menu opens: a month typed into a month box stands.
+''' </summary>
+<Collection("Database")>
+Public Class U2AcrossScreensTests
+
+    ''' <summary>Types into the box as its user does: focus, keys, then Tab out of it.</summary>
+    Private Shared Sub TypeInto(box As Control, text As String)
+        box.Focus()
+        Application.DoEvents()
+        box.Text = text
+        Application.DoEvents()
+        box.FindForm().SelectNextControl(box, True, True, True, True)
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>02-54 trial balance: the month boxes show the voucher-count popup; a typed month is not replaced by its row.</summary>
+    <Fact>
+    Public Sub ATypedMonthStandsOverThePopup()
+        Dim popup As Boolean
+        Dim kept As New List(Of Object)()
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuGtShisanhyoOutput", Sub(screen)
+                                            For Each name As String In {"uclFromOutputMonthID", "uclToOutputMonthID"}
+                                                Dim month = DirectCast(screen.Controls.Find(name, True).Single(), ZaiFwTsukiAppointTextEditor)
+                                                Dim box As Control = month.Controls.Find("txtTsukiAppoint", True).Single()
+                                                box.Focus()
+                                                Application.DoEvents()
+                                                popup = Application.OpenForms.OfType(Of JalnorexGuideForm2)().Any(Function(f) f.Visible)
+                                                TypeInto(box, "6")
+                                                kept.Add(month.Value)
+                                            Next
+                                        End Sub)
+        Assert.True(popup)
+        Assert.Equal({CObj(6D), CObj(6D)}, kept.ToArray())
+    End Sub
+
+    ''' <summary>
+    ''' The function-key bar fits its form: on the menu and on a screen the menu opens (02-37 daily total, scaled to its
+    ''' font as the menu is), every key lies inside the bar and the bar inside the form's client area.
+    ''' </summary>
+    <Fact>
+    Public Sub TheFunctionKeysLieInsideTheForm()
+        Dim outside As New List(Of String)()
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuSwNikkeiHyo", Sub(screen)
+                                      For Each form As Form In {screen, Application.OpenForms.OfType(Of frmZaiFwMenu)().Single()}
+                                          Dim bar As Control = form.Controls.Find("uclBaseFunction", True).First()
+                                          Dim area As Drawing.Rectangle = form.RectangleToScreen(form.ClientRectangle)
+                                          For Each key As Control In bar.Controls
+                                              Dim r As Drawing.Rectangle = key.RectangleToScreen(key.ClientRectangle)
+                                              If Not area.Contains(r) OrElse Not bar.RectangleToScreen(bar.ClientRectangle).Contains(r) Then outside.Add(form.Name & " " & key.Name & " " & r.ToString() & " in " & area.ToString())
+                                          Next
+                                      Next
+                                  End Sub)
+        Assert.True(outside.Count = 0, String.Join(Environment.NewLine, outside))
+    End Sub
+
+    ''' <summary>The controls of a print screen that lie under another shown control (a sibling above it or above a container of it).</summary>
+    Private Shared Function Covered(screen As Form, names As String()) As IEnumerable(Of String)
+        Dim found As New List(Of String)()
+        For Each name As String In names
+            Dim c As Control = screen.Controls.Find(name, True).Single()
+            Do While c.Parent IsNot Nothing
+                Dim parent As Control = c.Parent
+                Dim me_ As Control = c
+                For Each above As Control In parent.Controls.Cast(Of Control)().TakeWhile(Function(x) x IsNot me_)
+                    If above.Visible AndAlso above.Bounds.IntersectsWith(me_.Bounds) Then found.Add(name & " under " & above.Name)
+                Next
+                c = parent
+            Loop
+        Next
+        Return found
+    End Function
+
+    ''' <summary>
+    ''' Print screens show every control of their Designer: 02-54's month and option rows are not under an empty panel,
+    ''' and the report list (帳票名/部数) of 02-54 and 02-35 is not under the screens' own groups.
+    ''' </summary>
+    <Fact>
+    Public Sub PrintScreensCoverNoneOfTheirControls()
+        Dim under As New List(Of String)()
+        For Each job In {Tuple.Create("mnuGtShisanhyoOutput", {"uclFromOutputMonthID", "optOutputKbn0", "optKingakuTanni0", "shtReportList"}),
+                         Tuple.Create("mnuSwCheckListOutput", {"uclOutputFromMonth", "shtReportList"})}
+            Call New BMenuJob(Function(f) False).Run(job.Item1, Sub(screen) under.AddRange(Covered(screen, job.Item2)))
+        Next
+        Assert.True(under.Count = 0, String.Join(", ", under))
+    End Sub
+
+    ''' <summary>
+    ''' The report list of print screens names their reports in words, one copy each: 04-53 annual daily totals (the list's
+    ''' own default), 03-32 consumption-tax breakdown (the copies its Load sets) and 02-35 check list.
+    ''' </summary>
+    <Fact>
+    Public Sub PrintScreensListTheirReportsInWords()
+        Dim listed As New List(Of String)()
+        For Each menuID As String In {"mnuHjNenkanShukeiOutput", "mnuShKeisanOutput", "mnuSwCheckListOutput"}
+            Call New BMenuJob(Function(f) False).Run(menuID, Sub(screen)
+                                                                 Dim list = DirectCast(screen.Controls.Find("shtReportList", True).Single(), GrapeCity.Win.ElTabelle.Sheet)
+                                                                 listed.Add(list(2, 0).Text & "/" & list(8, 0).Text)
+                                                             End Sub)
+        Next
+        Assert.Equal({"年間日別集計表/1", "消費税計算内訳表(課税標準額)/1", "仕訳チェックリスト/1"}, listed.ToArray())
+    End Sub
+
+    ''' <summary>
+    ''' Words, not identifiers, in the program's Japanese: the menu's button 02-37 and its bottom links inside their panel,
+    ''' the journal screen's (02-31) menu bar, a message box (04-53 printed with no month), and the weekday of a date.
+    ''' </summary>
+    <Fact>
+    Public Sub TheMenuTheJournalScreenAndMessagesShowWords()
+        Dim seen As New List(Of String)()
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuSwShiwakeInput", Sub(screen)
+                                         Dim menu As frmZaiFwMenu = Application.OpenForms.OfType(Of frmZaiFwMenu)().Single()
+                                         seen.Add(BMenuJob.OwnButton(menu, "mnuSwNikkeiHyo", Nothing).Text)
+                                         Dim help As Control = menu.Controls.Find("JalnorexQuickHelp1", True).Single()
+                                         seen.Add(String.Join(",", help.Controls.Cast(Of Control)().Where(Function(l) help.ClientRectangle.Contains(l.Bounds)).Select(Function(l) l.Text)))
+                                         seen.Add(String.Join(",", screen.Menu.MenuItems.Cast(Of MenuItem)().Take(3).Select(Function(i) i.Text)))
+                                         seen.Add(WeekdayName(Weekday(New Date(2026, 4, 10))))
+                                     End Sub)
+        Dim printing As New BMenuJob(Function(f) False)
+        printing.Run("mnuHjNenkanShukeiOutput", Sub(screen)
+                                                    DirectCast(screen.Controls.Find("uclOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = Nothing
+                                                    BMenuJob.Press(screen, 9)
+                                                End Sub)
+        seen.Add(printing.Messages.FirstOrDefault())
+        Assert.Equal({"37 日計表作成", "システムの特徴,処理の流れ,出力帳表サンプル,Ｑ＆Ａ", "表示,会計チェック,登録・訂正", "金曜日", "OK 月の範囲が正しくありません。"}, seen.ToArray())
+    End Sub
+
+    ''' <summary>02-35 check list previewed for a month with a voucher: the preview window closes by its own button.</summary>
+    <Fact>
+    Public Sub ThePreviewClosesByItsButton()
+        Dim preview As Form = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    Dim close As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "閉じる")
+                                    If close Is Nothing Then Return False
+                                    preview = f
+                                    close.PerformClick()
+                                    Return True
+                                End Function)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Using cmd As New SqlCommand("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 99171, 0, '0', @p0, 1, 1700, 5, 1700, 1700)", con)
+                cmd.Parameters.AddWithValue("@p0", New Date(2026, 5, 17))
+                cmd.ExecuteNonQuery()
+            End Using
+            Try
+                job.Run("mnuSwCheckListOutput", Sub(screen)
+                                                    For Each name As String In {"uclOutputFromMonth", "uclOutputToMonth"}
+                                                        TypeInto(screen.Controls.Find(name, True).Single().Controls.Find("txtTsukiAppoint", True).Single(), "5")
+                                                    Next
+                                                    BMenuJob.Press(screen, 9)
+                                                End Sub)
+            Finally
+                Using cmd As New SqlCommand("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99171", con)
+                    cmd.ExecuteNonQuery()
+                End Using
+            End Try
+        End Using
+        Assert.True(preview IsNot Nothing, String.Join(" | ", job.Messages.Concat(job.Errors)))
+        Assert.True(preview.IsDisposed)
+    End Sub
+
+    ''' <summary>
+    ''' 08-31 calculation period, set once before (a period kind saved): F10 asks whether to change the period, its words
+    ''' from the message master with the dates and period names in place (the account-system question before it answered
+    ''' Yes, this one No: nothing is saved).
+    ''' </summary>
+    <Fact>
+    Public Sub AMessageShowsItsParameterValues()
+        Dim boxes As Integer = 0
+        Dim job As New BMenuJob(Function(f)
+                                    boxes += 1
+                                    Return If(boxes = 1, BMenuJob.Yes(f), BMenuJob.No(f))
+                                End Function)
+        CCfCashFlowOn.Run("1", Sub() job.Run("mnuCfKeisanKikanSettei", Sub(screen)
+                                                                          DirectCast(screen.Controls.Find("optKeisanKikankbn1", True)(0), RadioButton).Checked = True
+                                                                          BMenuJob.Press(screen, 10)
+                                                                      End Sub))
+        Dim asked As String = job.Messages.Single(Function(m) m.Contains("計算期間を"))
+        Assert.DoesNotContain("MessageParameter", asked)
+        Assert.DoesNotContain("{", asked)
+        Assert.Contains("年 4月 1日～", asked)
+    End Sub
+
+End Class
