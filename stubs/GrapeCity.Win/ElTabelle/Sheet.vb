@@ -448,6 +448,11 @@ Namespace GrapeCity.Win.ElTabelle
             Dim cur As DataGridViewCell = View.CurrentCell
             If cur Is Nothing Then Return
             If cur.RowIndex = m_LastRow AndAlso cur.ColumnIndex = m_LastColumn Then Return
+            ' nor is the first cell the view takes when its window is made, before the grid has had the focus
+            If m_LastRow < 0 AndAlso Not ContainsFocus Then
+                m_LastRow = cur.RowIndex : m_LastColumn = cur.ColumnIndex
+                Return
+            End If
             Dim oldRow As Integer = m_LastRow, oldColumn As Integer = m_LastColumn
             ' while the grid tells that a cell is left, its active cell is still the one left (as the grid's own
             ' LeaveCell handlers read it)
@@ -1920,7 +1925,7 @@ Namespace GrapeCity.Win.ElTabelle
                 End If
             End If
             ' a bound grid follows its rows: added, removed or reordered records fill it again, a record changed in
-            ' code fills its own row (one the sheet is editing keeps its edit)
+            ' code fills its own row once the change is over (one the sheet is editing then keeps its edit)
             If view IsNot m_BoundView Then
                 If m_BoundView IsNot Nothing Then RemoveHandler m_BoundView.ListChanged, AddressOf BoundView_ListChanged
                 m_BoundView = view
@@ -1957,8 +1962,12 @@ Namespace GrapeCity.Win.ElTabelle
             If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded OrElse e.ListChangedType = System.ComponentModel.ListChangedType.ItemDeleted OrElse
                    e.ListChangedType = System.ComponentModel.ListChangedType.ItemMoved OrElse e.ListChangedType = System.ComponentModel.ListChangedType.Reset Then
                 FillFromSource()
-            ElseIf e.ListChangedType = System.ComponentModel.ListChangedType.ItemChanged AndAlso Not EditState AndAlso e.NewIndex >= 0 AndAlso e.NewIndex < m_MaxMRows Then
-                FillRecord(m_BoundView, e.NewIndex)
+            ElseIf e.ListChangedType = System.ComponentModel.ListChangedType.ItemChanged AndAlso Me.IsHandleCreated Then
+                ' once the change is over (a caller writing a row's cells back one by one keeps the ones not written yet)
+                Dim view As System.Data.DataView = m_BoundView, index As Integer = e.NewIndex
+                Me.BeginInvoke(New Action(Sub()
+                                              If view Is m_BoundView AndAlso Not EditState AndAlso index >= 0 AndAlso index < m_MaxMRows AndAlso index < view.Count Then FillRecord(view, index)
+                                          End Sub))
             End If
         End Sub
 
