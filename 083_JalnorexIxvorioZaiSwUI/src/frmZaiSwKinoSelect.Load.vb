@@ -42,13 +42,12 @@ Partial Public Class frmZaiSwKinoSelect
             'DataHolderから基本情報を取り出す
             Me.basicInfo = Me.kinoSelectHolder.ZaiBasicInfo
             ' Closing assigns this field back to the holder. The maximum row count below is the
-            ' largest integer found in the Text of the uclZandakaKamokuNaibuID editors; for
-            ' example, texts "3", "17" and "9" give 17. Text that is not an integer, or no editor
-            ' with that name prefix, throws, and the catch reports it.
+            ' largest row number in the Tag of the uclZandakaKamokuNaibuID editors (the row the
+            ' guide handlers read there); for example, tags "3", "17" and "9" give 17.
             Me.ZandakaPopupData = Me.kinoSelectHolder.ZandakaPopupData
             ' 残高表示最大行数設定
             Me.zandakaMaxRow = (From ctl As Control In Me.pnlZandakaList.Controls().Cast(Of Control) _
-                                Where (ctl.Name.StartsWith("uclZandakaKamokuNaibuID"))).Max(Function(s) Integer.Parse(s.Text))
+                                Where (ctl.Name.StartsWith("uclZandakaKamokuNaibuID"))).Max(Function(s) Integer.Parse(CStr(s.Tag)))
 
             '更新チェック用データ設定
             For Each rowPopupData As Fw.Data.ZaiZandakaPopupData.M_ZaiZandakaPopupRow In Me.ZandakaPopupData.M_ZaiZandakaPopup
