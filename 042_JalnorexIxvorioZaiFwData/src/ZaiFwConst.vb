@@ -1063,9 +1063,6 @@ Public Class ZaiFwConst
         ' The month editors of the Hj totals: 翌期 (Chokugo, Jigyou) against 当期 (Tsuki).
         Chokugo = 0
         Jigyou = 0
-        ' The period the journal screens' month selector reads its dates in (083 frmZaiSwShiwakeInputBase
-        ' GetGetsujiSelectorFromDate passes 1 for it to GetTsukiFromDateDBLess, whose 1 is the current term).
-        KESSAN_1KI = 1
         ' The current term (1): a slip up to ToJigyoNendo, the check-period month editors and the
         ' error-check output kinds paired with Toki.
         GenKi = 1
