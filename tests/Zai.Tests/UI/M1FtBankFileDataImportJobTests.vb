@@ -60,9 +60,8 @@ Public Class M1FtBankFileDataImportJobTests
             End Sub)
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
         Assert.Equal({"4 10 普通預金 売上高 50,000 振込 カ）トリヒキ", "4 12 支払手数料 普通預金 12,000 デンキダイ"}, listed)
-        ' saved net of tax, each with its 10% tax line, as the client keeps its books
-        Assert.Equal({"04/10/2026 00:00:00|2|5|45455", "04/12/2026 00:00:00|7|2|10909"}, saved.Where(Function(v) v.Split("|"c)(1) <> "10" AndAlso v.Split("|"c)(2) <> "10" AndAlso v.Split("|"c)(2) <> "11"))
-        Assert.Equal({"4545", "1091"}, saved.Select(Function(v) v.Split("|"c)(3)).Where(Function(a) a = "4545" OrElse a = "1091"))
+        ' saved net of their 10% tax (the client's tax lines are left out of the vouchers)
+        Assert.Equal({"04/10/2026 00:00:00|2|5|45455", "04/12/2026 00:00:00|7|2|10909"}, saved)
     End Sub
 
     ''' <summary>The rules a user saves on the mapping screens for 普通預金: deposits of 振込 to 売上高, withdrawals of デンキ to 支払手数料.</summary>

@@ -14,7 +14,7 @@ Imports Jalnorex.Ixvorio.Zai.Ft.UI
 <Collection("Database")>
 Public Class M1FtReceiptDataImportJobTests
 
-    ''' <summary>A receipt of コンビニABC is listed with 支払手数料 against 現金 (the own and counter default rules), and F10 saves it net of its 10% tax.</summary>
+    ''' <summary>A receipt of コンビニABC is listed with 支払手数料 against 現金 (the own and counter default rules), and F10 saves it net of its 10% tax (the client's tax line is left out of the vouchers).</summary>
     <Fact>
     Public Sub AReceiptIsAnalysedListedAndSaved()
         Dim listed As String = Nothing, images As String = Nothing
@@ -35,7 +35,7 @@ Public Class M1FtReceiptDataImportJobTests
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
         Assert.Equal("R08.04.15 ﾚｼｰﾄ･領収書 コンビニABC 1100", images)
         Assert.Equal("4 15 支払手数料 現金 1,100 コンビニABC", listed)
-        Assert.Equal({"04/15/2026 00:00:00|7|1|1000", "04/15/2026 00:00:00|10|1|100"}, saved)
+        Assert.Equal({"04/15/2026 00:00:00|7|1|1000"}, saved)
     End Sub
 
     ''' <summary>

@@ -20,7 +20,7 @@ Public Class M1FtSharedImportJobTests
         Try
             Import("mnuFtBillOneFileImport", "B01", "003", " ", 4, 6, Nothing,
                    Function(f) FtScreen.IsFileDialog(f) AndAlso FtScreen.OpenFile(f, csv),
-                   "5 10 仕入高 買掛金 33,000 カ）シイレサキ", "6|4|30000", "3000")
+                   "5 10 仕入高 買掛金 33,000 カ）シイレサキ", "6|4|30000")
         Finally
             File.Delete(csv)
         End Try
@@ -40,7 +40,7 @@ Public Class M1FtSharedImportJobTests
                        FtScreen.Find(Of Button)(f, "btnOK").PerformClick()
                        Return True
                    End Function,
-                   listed, saved, "500")
+                   listed, saved)
         Finally
             FtScreen.Sql("DELETE FROM M_FwkKomonsakiValue WHERE JimushoID = '0001' AND KomonsakiID = '1001'")
         End Try
@@ -48,11 +48,11 @@ Public Class M1FtSharedImportJobTests
 
     ''' <summary>
     ''' Runs the import with the own and counter default rules of the service (accounts by internal ID) and the records
-    ''' stored (a CSV line, or Nothing); asserts the first listed line and the vouchers F10 saves: the line net of tax
-    ''' (debit, credit, amount) and its tax line's amount (which tax account takes it is the seed's tax classes' matter).
+    ''' stored (a CSV line, or Nothing); asserts the first listed line and the voucher F10 saves: the line net of tax
+    ''' (debit, credit, amount; the client's tax line is left out of the vouchers).
     ''' </summary>
     Private Shared Sub Import(menuID As String, service As String, dataClass As String, payment As String, own As Integer, counter As Integer,
-                              stored As String, answer As Func(Of Form, Boolean), listed As String, net As String, tax As String)
+                              stored As String, answer As Func(Of Form, Boolean), listed As String, net As String)
         Dim lastSerial As Integer = CInt(FtScreen.Sql("SELECT COALESCE(MAX(SerialNumber), 0) FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1"))
         Dim shown As String = Nothing
         Dim written As List(Of String) = Nothing
@@ -82,7 +82,7 @@ Public Class M1FtSharedImportJobTests
             End Sub)
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
         Assert.Equal(listed, shown)
-        Assert.Equal({net, tax}, written.Select(Function(w, i) If(i = 0, w, w.Split("|"c)(2))))
+        Assert.Equal({net}, written)
     End Sub
 
 End Class
