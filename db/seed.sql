@@ -360,33 +360,34 @@ INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemNa
 
 -- cash-flow adjustment: the input category of the adjustment-account screen (048 frmZaiCfChoseiKamokuInput takes row 0;
 -- code and name as 048 frmZaiCfChoseiKamokuShosaiSettei.Designer.vb:89/178 show the same box) and the four item kinds of
--- its sheet (KbnNameID 25, codes '0'-'3' of frmZaiCfChoseiKamokuInput.vb:1803-1817; no name stands in the code, so the
--- name is the code)
+-- its sheet (KbnNameID 25, codes '0'-'3' of frmZaiCfChoseiKamokuInput.vb:1803-1817, named as the fields that keep them:
+-- inyoKoumoku 引用, inputKoumoku 入力, shukeiKoumoku 集計, checkKoumoku チェック項目)
 INSERT INTO M_ZaiCFChoseiInputKbnName (JimushoID, NaibuID, ChoseiInputKbn, ChoseiInputKbnName, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'01', N'現金及び現金同等物の調整', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'25', N'0', N'0', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'25', N'1', N'1', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'25', N'2', N'2', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'25', N'3', N'3', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'25', N'0', N'引用項目', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'25', N'1', N'入力項目', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'25', N'2', N'集計項目', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'25', N'3', N'チェック項目', N'zai01', N'2026-04-01');
 -- the cash-flow account screen's choices (048 frmZaiCfKamokuInput): heading/detail kind KbnNameID 22 (codes '0'-'4' of
 -- 078 ZaiCfConst.MidashiMeisaiKbn*), plus/minus 23 ('0' plus, else minus: frmZaiCfKamokuInput.7.vb:269-285), quote basis 24
--- ('0'-'4': .7.vb:293-320), identified-account kind 38 ('1'-'3' and the '4' the sheet leaves out: .7.vb:240-258); no name
--- stands in the code, so each name is its code
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'22', N'0', N'0', N'0', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'22', N'1', N'1', N'1', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'22', N'2', N'2', N'2', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'22', N'3', N'3', N'3', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'22', N'4', N'4', N'4', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'23', N'0', N'0', N'0', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'23', N'1', N'1', N'1', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'24', N'0', N'0', N'0', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'24', N'1', N'1', N'1', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'24', N'2', N'2', N'2', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'24', N'3', N'3', N'3', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'24', N'4', N'4', N'4', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'38', N'1', N'1', N'1', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'38', N'2', N'2', N'2', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'38', N'3', N'3', N'3', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'38', N'4', N'4', N'4', N'zai01', N'2026-04-01');
+-- ('0'-'4': .7.vb:293-320), identified-account kind 38 ('1'-'3' and the '4' the sheet leaves out: .7.vb:240-258); each
+-- named as 078 ZaiCfConst names its code (MidashiMeisaiKbnMeisai 明細 ..., in the words of the kind box's designer items, KagenKbnKasan 加算 / Gensan 減算,
+-- ChoseiKamokuInyoKbnZoGenSagaku 増減差額 ..., ShikibetsuKanjokamoku 勘定科目 ...; the sheet shows the short name 2)
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'22', N'0', N'明細', N'明細', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'22', N'1', N'集計', N'集計', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'22', N'2', N'見出し（タイトル）', N'見出し（タイトル）', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'22', N'3', N'見出し（引用）', N'見出し（引用）', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'22', N'4', N'見出し（集計）', N'見出し（集計）', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'23', N'0', N'加算', N'加算', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'23', N'1', N'減算', N'減算', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'24', N'0', N'増減差額', N'増減差額', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'24', N'1', N'借方発生', N'借方発生', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'24', N'2', N'貸方発生', N'貸方発生', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'24', N'3', N'期首残高', N'期首残高', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'24', N'4', N'期末残高', N'期末残高', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'38', N'1', N'勘定科目', N'勘定', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'38', N'2', N'合計科目', N'合計', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'38', N'3', N'調整科目', N'調整', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'38', N'4', N'CF科目', N'CF', N'zai01', N'2026-04-01');
 
 -- the compound-entry system account (複合) the ledgers and the trial balance find by its element id (054
 -- GetKamokuDataByYosoShikibetsuID "FukugoKanjo"); YosoKbn 'FK' only has to match its element row

@@ -375,6 +375,9 @@ Partial Public Class frmZaiCfKamokuInput
         Me.cfKamokuData.M_ZaiCFKamoku.DefaultView.RowFilter = String.Empty
 
         '見出し明細区分コンボボックスの設定
+        ' The kind shown for the item is the item's own, not a change the user makes, so the change handler
+        ' (which re-points totals, adds a first row or asks to delete the settings) stays out of it.
+        Me.midashiChangeStopFlg = True
         'データロード
         If tmpMeisaiKbn = "0" Or tmpMeisaiKbn = "1" Then
             Me.cboMidashiMeisaiKbn.Items.Clear()
@@ -402,6 +405,7 @@ Partial Public Class frmZaiCfKamokuInput
             Me.cboMidashiMeisaiKbn.Enabled = False
             Me.kbnNameInfoData.M_ZaiKbnNameInfo.DefaultView.RowFilter = String.Empty
         End If
+        Me.midashiChangeStopFlg = False
 
         '集計先CF科目内部ID
         Me.SetSF6SF7Key()

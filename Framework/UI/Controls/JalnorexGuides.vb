@@ -165,8 +165,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         ''' </summary>
         Private Sub FollowTarget()
             Dim sheet As JalnorexSheetEx = DgdGuide
-            If sheet Is Nothing OrElse (TargetControl Is Nothing AndAlso TargetCell() Is Nothing) Then Return
-            Dim text As String = If(TargetControl IsNot Nothing, TargetControl.Text, TargetCell().Text)
+            If sheet Is Nothing OrElse (TargetControl Is Nothing AndAlso TargetCellText() Is Nothing) Then Return
+            Dim text As String = If(TargetControl IsNot Nothing, TargetControl.Text, TargetCellText())
             m_RowTaken = False
             If isPrefixSearch AndAlso text <> "" AndAlso GuideView.Table IsNot Nothing AndAlso DataIndexTargetCode >= 0 AndAlso DataIndexTargetCode < GuideView.Table.Columns.Count Then
                 ' 現在行が合えばそのまま(一覧で選んだ行のコードが入力欄に入ったとき)
@@ -187,10 +187,15 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             m_PlacedRow = sheet.ActivePosition.Row
         End Sub
 
-        ''' <summary>入力欄のない、複数行シートのセルに付くガイドの、そのセル(TargetMRowSheet の TargetMRowSheetPosition)</summary>
-        Private Function TargetCell() As MCell
-            If TargetControl IsNot Nothing OrElse TargetMRowSheet Is Nothing OrElse Not TypeOf TargetMRowSheetPosition Is MPosition Then Return Nothing
-            Return TargetMRowSheet(DirectCast(TargetMRowSheetPosition, MPosition))
+        ''' <summary>
+        ''' 入力欄のない、シートのセルに付くガイドの、そのセルの文字(複数行シートは TargetMRowSheet の TargetMRowSheetPosition、
+        ''' シートは TargetWorkSheet の TargetWorkSheetPosition)。セルに付かないガイドは Nothing
+        ''' </summary>
+        Private Function TargetCellText() As String
+            If TargetControl IsNot Nothing Then Return Nothing
+            If TargetMRowSheet IsNot Nothing AndAlso TypeOf TargetMRowSheetPosition Is MPosition Then Return TargetMRowSheet(DirectCast(TargetMRowSheetPosition, MPosition)).Text
+            If TargetWorkSheet IsNot Nothing AndAlso TypeOf TargetWorkSheetPosition Is Position Then Return TargetWorkSheet(DirectCast(TargetWorkSheetPosition, Position)).Text
+            Return Nothing
         End Function
 
         ''' <summary>GuideView の内容で一覧を作り直します</summary>
@@ -271,10 +276,10 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Dim sheet As JalnorexSheetEx = DgdGuide
             If sheet IsNot Nothing AndAlso m_GuideForm.Visible Then
                 ' シートのセルに打たれたコードは、閉じるときに一覧の行を合わせます(空のセルでは一覧の現在行のまま)
-                Dim cell As MCell = TargetCell()
-                If cell IsNot Nothing AndAlso cell.Text <> "" Then FollowTarget()
+                Dim cellText As String = TargetCellText()
+                If cellText <> "" Then FollowTarget()
                 Dim r As Integer = sheet.ActivePosition.Row
-                Dim follows As Boolean = TargetControl IsNot Nothing OrElse (cell IsNot Nothing AndAlso cell.Text <> "" AndAlso isPrefixSearch)
+                Dim follows As Boolean = TargetControl IsNot Nothing OrElse (cellText <> "" AndAlso isPrefixSearch)
                 If r >= 0 AndAlso r < GuideView.Count AndAlso (Not follows OrElse m_RowTaken OrElse r <> m_PlacedRow) Then
                     Dim table As DataTable = GuideView.Table.Clone()
                     table.ImportRow(GuideView(r).Row)
