@@ -51,6 +51,10 @@ Partial Public Class frmZaiSwMotochoInput
             Me.dgdMotochoList.ColumnHeaders(column).Caption = CStr(TemplateColumnsOfLedger(column)(0))
             template.ColumnWidths(column) = CInt(TemplateColumnsOfLedger(column)(1))
         Next
+        ' the columns after these take the row's other data by column name: unseen
+        For column As Integer = TemplateColumnsOfLedger.Length To TemplateColumnsOfLedger.Length + 199
+            template.ColumnWidths(column) = 0
+        Next
         Me.dgdMotochoList.Template = template
         MyBase.OnLoad(e)
     End Sub

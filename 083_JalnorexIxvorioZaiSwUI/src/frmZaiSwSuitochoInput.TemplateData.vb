@@ -58,6 +58,10 @@ Partial Public Class frmZaiSwSuitochoInput
             Me.dgdShiwakeDenpyo.ColumnHeaders(column).Caption = CStr(TemplateColumnsOfBook(column)(0))
             template.Cells.SetColumnWidth(column, CInt(TemplateColumnsOfBook(column)(1)))
         Next
+        ' the columns after these take the row's other data by column name: unseen
+        For column As Integer = TemplateColumnsOfBook.Length To TemplateColumnsOfBook.Length + 199
+            template.ColumnWidths(column) = 0
+        Next
         Me.dgdShiwakeDenpyo.Template = template
         MyBase.OnLoad(e)
     End Sub

@@ -65,7 +65,7 @@ Public Class ZaiFwShiwakeInputBaseDataHolder
     Private m_KariukeShohizeiNaibuID As Integer = 0 '借受消費税科目内部ID
     Private m_KaribaraiShohizeiNaibuID As Integer = 0   '借払消費税科目内部ID
     ''' <summary>
-    ''' -1 is the starting value before any screen sets the form type.
+    ''' -1 until the holder is made (New takes the saved expansion).
     ''' </summary>
     Private m_FormExpansionType As Integer = -1  '画面種別（0....摘要入力画面1以上...伝票入力）
     Private m_OptionLicense() As Integer  'オプションライセンス
@@ -122,6 +122,8 @@ Public Class ZaiFwShiwakeInputBaseDataHolder
 
         m_ColorSearchShijiData = New ZaiFwColorSearchShijiDataHolder(colorSearchShijiData)
         m_UserContext = usercontext
+        ' the screens open in the expansion saved for the program (the function select compares its choice with it)
+        m_FormExpansionType = Framework.UI.SizeChangeController.LoadFontSize()
         common = Zai.Fw.UI.ZaiFwUIUtil.CommonControl(usercontext)
         If ZaiFwUIUtil.IsMultiUserEnable = True Then
             If common.isMainInput OrElse common.isSubInput Then

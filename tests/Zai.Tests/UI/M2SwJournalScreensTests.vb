@@ -1,0 +1,329 @@
+Imports System.Data.SqlClient
+Imports System.Reflection
+Imports System.Drawing
+Imports GrapeCity.Win.ElTabelle
+Imports Jalnorex.Ixvorio.Framework.DataAccess
+
+''' <summary>
+''' The journal entry's other screens (083), opened where the program opens them from the journal screen
+''' (mnuSwShiwakeInput): the cash book of its input-mode menu, the ledger and day book of its display menu, the
+''' continuous search, the input settings and the function select; and the inventory calculation of its own menu
+''' button (mnuSwJidoTanaoroshiKeisan). Vouchers a test writes are the client's May vouchers of the test's own numbers and
+''' are removed at the end.
+''' </summary>
+<Collection("Database")>
+Public Class M2SwJournalScreensTests
+
+    ''' <summary>The journal screen's input style (0 the journal) is the client's last choice: each test starts from it.</summary>
+    Private Shared ReadOnly JournalStyle As Object()() = {New Object() {"M_ZaiBasicInfo", "ShiwakeInputStyleKbn", "0"}}
+
+    ''' <summary>
+    ''' 入力形態 > 出納帳: cash book 111 with May chosen, a receipt of 8,888 from 売上高 typed and confirmed is written when
+    ''' the book closes, and the journal button opens the book again (the style is remembered) showing it with its balance.
+    ''' </summary>
+    <Fact>
+    Public Sub TheCashBookSavesAVoucherAndShowsItAgain()
+        Dim balance As Object = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            ClientSettings.Run(JournalStyle, Sub() job.Run("mnuSwShiwakeInput", Sub(journal)
+                Dim book As Form = PressMenu(journal, "mnuSwSuitochoInputItem")
+                ChooseCashBook(book)
+                For Each typed In {({"txtDenpyoNumber", "88"}), ({"txtDenpyoDateMonth", "5"}), ({"txtDenpyoDateDay", "12"}),
+                                   ({"uclAitekataKamokuCode", "511"}), ({"txtNyukingaku", "8888"})}
+                    TypeInto(Field(Of Control)(book, typed(0)), typed(1))
+                Next
+                Field(Of Control)(book, "uclTekiyo").Focus()
+                Application.DoEvents()
+                Field(Of Button)(book, "btnBaseAffirmation").PerformClick()
+                Application.DoEvents()
+                book.Close()
+                Application.DoEvents()
+                Dim again As Form = job.Open("mnuSwShiwakeInput")
+                ChooseCashBook(again)
+                balance = Field(Of DataView)(again, "ShiwakeDataView").Cast(Of DataRowView)().
+                    Where(Function(r) Object.Equals(r("NyukinKingaku"), 8888D)).Select(Function(r) r("GenzaiZandaka")).FirstOrDefault()
+            End Sub))
+            Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+            Assert.Equal({New Date(2026, 5, 12), 1, 5}, Voucher("SELECT DenpyoDate, KariKamokuNaibuID, KashiKamokuNaibuID FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND Kingaku = 8888"))
+            Assert.Equal(8888D, CDec(balance))
+        Finally
+            Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND Kingaku = 8888")
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 表示 > 元帳: the months 5 to 5 and account 111 confirmed open the ledger with the voucher it holds (4,321 on the
+    ''' credit side); its copy to the stacker (behind the VerR07 option, pressed behind it) runs the ledger's own handler;
+    ''' the voucher corrected in the input area (No. 8, 23 May, 売上高, 2,468) is written when the ledger closes and the
+    ''' ledger confirmed again shows it on the debit side.
+    ''' </summary>
+    <Fact>
+    Public Sub TheLedgerSavesAVoucherCorrectedInItAndShowsItAgain()
+        Dim info As String = Nothing
+        Dim before As String() = Nothing
+        Dim after As String() = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku, Tekiyo) VALUES ('0001', 1, 99504, 0, '0', 6, @p0, 2, 4321, 1, 4321, 4321, N'元帳')", New Date(2026, 5, 21))
+            ClientSettings.Run(JournalStyle, Sub() job.Run("mnuSwShiwakeInput", Sub(journal)
+                Dim shiji As Form = PressMenu(journal, "mnuSwMotochoInputItem")
+                TypeInto(Field(Of Control)(shiji, "uclFromMonth"), "5")
+                TypeInto(Field(Of Control)(shiji, "uclToMonth"), "5")
+                Dim account As Object = Field(Of Control)(shiji, "uclKamokuHojoCode")
+                TypeInto(Field(Of Control)(account, "txtKamokuCode"), "111")
+                Field(Of Control)(account, "txtHojoKamokuCode").Focus()
+                Dim ledger As Form = Confirm(shiji)
+                before = LedgerRow(ledger)
+                PressMenu(ledger, "mnuSwStackerDuplicateMenuItem")
+                info = Field(Of Control)(ledger, "lblInfo").Text
+                For Each typed In {({"txtDenpyoNumber", "8"}), ({"txtDenpyoDateMonth", "5"}), ({"txtDenpyoDateDay", "23"}),
+                                   ({"uclKariKamokuCode", "111"}), ({"uclKashiKamokuCode", "511"}), ({"txtKingaku", "2468"})}
+                    TypeInto(Field(Of Control)(ledger, typed(0)), typed(1))
+                Next
+                Field(Of Control)(ledger, "uclTekiyo").Focus()
+                Application.DoEvents()
+                Field(Of Button)(ledger, "btnBaseAffirmation").PerformClick()
+                Application.DoEvents()
+                ledger.Close()
+                Application.DoEvents()
+                Dim again As Form = Confirm(shiji)
+                after = LedgerRow(again)
+                again.Close()
+                Application.DoEvents()
+                shiji.Close()
+                Application.DoEvents()
+            End Sub))
+            Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+            Assert.Equal({"6", "5", "21", "131", "0", "4,321"}, before)
+            Assert.Equal("≪仕訳をコピーしました≫", info)
+            Assert.Equal({"8", "5", "23", "511", "2,468", "0"}, after)
+        Finally
+            Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99504")
+        End Try
+    End Sub
+
+    ''' <summary>表示 > 日記帳: 1 to 31 May confirmed open the day book listing the month's voucher.</summary>
+    <Fact>
+    Public Sub TheDayBookListsTheVouchersOfTheChosenMonth()
+        Dim shown As String() = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku, Tekiyo) VALUES ('0001', 1, 99501, 0, '0', 5, @p0, 1, 5678, 5, 5678, 5678, N'日記帳')", New Date(2026, 5, 20))
+            ClientSettings.Run(JournalStyle, Sub() job.Run("mnuSwShiwakeInput", Sub(journal)
+                Dim shiji As Form = PressMenu(journal, "mnuSwNikkichoInputItem")
+                For Each typed In {({"txtFromDenpyoMonth", "5"}), ({"txtFromDenpyoDay", "1"}), ({"txtToDenpyoMonth", "5"}), ({"txtToDenpyoDay", "31"})}
+                    TypeInto(Field(Of Control)(shiji, typed(0)), typed(1))
+                Next
+                Dim list As Form = Confirm(shiji)
+                Dim sheet = Field(Of MultiRowSheet)(list, "dgdNikkiChoList")
+                shown = {1, 2, 3, 4, 7, 10, 11}.Select(Function(c) sheet(0, c, 0).Text).ToArray()
+                list.Close()
+                Application.DoEvents()
+                shiji.Close()
+                Application.DoEvents()
+            End Sub))
+            Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+            Assert.Equal({"5", "5", "20", "111", "511", "5,678", "日記帳"}, shown)
+        Finally
+            Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99501")
+        End Try
+    End Sub
+
+    ''' <summary>表示 > 連続検索: an amount of 6,789 to 6,789 confirmed shows the voucher of that amount in the journal's input area.</summary>
+    <Fact>
+    Public Sub TheContinuousSearchFindsAVoucherByItsAmount()
+        Dim found As String() = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiSwRenzokuSearchShiji" Then Return False
+                                    TypeInto(Field(Of Control)(f, "txtKingakuFrom"), "6789")
+                                    TypeInto(Field(Of Control)(f, "txtKingakuTo"), "6789")
+                                    Field(Of Control)(f, "txtTekiyo1").Focus()
+                                    Application.DoEvents()
+                                    Field(Of Button)(f, "btnBaseAffirmation").PerformClick()
+                                    Return True
+                                End Function)
+        Try
+            Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku, Tekiyo) VALUES ('0001', 1, 99502, 0, '0', 6, @p0, 1, 6789, 5, 6789, 6789, N'検索')", New Date(2026, 5, 21))
+            Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku, Tekiyo) VALUES ('0001', 1, 99503, 0, '0', 7, @p0, 2, 1111, 5, 1111, 1111, N'他')", New Date(2026, 5, 22))
+            ClientSettings.Run(JournalStyle, Sub() job.Run("mnuSwShiwakeInput", Sub(journal)
+                PressMenu(journal, "mnuSwRenzokuSearchItem")
+                found = {"txtDenpyoNumber", "txtDenpyoDateDay", "uclKariKamokuCode", "txtKingaku"}.Select(Function(n) Field(Of Control)(journal, n).Text).ToArray()
+            End Sub))
+            Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+            Assert.Equal({"6", "21", "111", "6,789"}, found)
+        Finally
+            Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (99502, 99503)")
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 入力項目選択: 借方補助 set to 固定コピー and confirmed, the journal's debit sub-account box takes the colour of a field
+    ''' that is not typed in (the setting is put back at the end).
+    ''' </summary>
+    <Fact>
+    Public Sub AChangedInputSettingChangesTheJournalScreen()
+        Dim before As Color, after As Color
+        Dim job As New BMenuJob(Function(f) False)
+        ClientSettings.Run(JournalStyle.Concat({New Object() {"M_ZaiInputSettei", "TanitsuKariHojoInputSettei", "0"}}).ToArray(),
+                           Sub() job.Run("mnuSwShiwakeInput", Sub(journal)
+                               ClickMay(journal)
+                               before = Field(Of Control)(journal, "uclKariHojoCode").BackColor
+                               Dim settei As Form = PressMenu(journal, "mnuInputItemSelectItem")
+                               Field(Of RadioButton)(settei, "optTanitsuKariHojoInputSettei1").Checked = True
+                               Field(Of Button)(settei, "btnBaseAffirmation").PerformClick()
+                               Application.DoEvents()
+                               after = Field(Of Control)(journal, "uclKariHojoCode").BackColor
+                           End Sub))
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+        Assert.Equal(SystemColors.Window, before)
+        Assert.NotEqual(before, after)
+    End Sub
+
+    ''' <summary>機能選択: the function select opens with the client's settings (3 rows a voucher in the journal's list).</summary>
+    <Fact>
+    Public Sub TheFunctionSelectShowsTheClientsSettings()
+        Dim threeRows As Boolean
+        Dim job As New BMenuJob(Function(f) False)
+        ClientSettings.Run(JournalStyle, Sub() job.Run("mnuSwShiwakeInput", Sub(journal)
+                                                                              Dim kino As Form = PressMenu(journal, "mnuSwKinoSelectItem")
+                                                                              threeRows = Field(Of RadioButton)(kino, "optShiwakeRowKbn1").Checked
+                                                                              kino.Close()
+                                                                              Application.DoEvents()
+                                                                          End Sub))
+        Assert.True(job.Errors.Count = 0 AndAlso job.Messages.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+        Assert.True(threeRows)
+    End Sub
+
+    ''' <summary>
+    ''' mnuSwJidoTanaoroshiKeisan: with April's purchases of 300,000 and sales of 200,000, April chosen (the last month
+    ''' processed) and a cost ratio of 70%, the calculation shows closing stock of 160,000 and 確認 writes the month-end
+    ''' voucher 商品 / 期末商品棚卸高.
+    ''' </summary>
+    <Fact>
+    Public Sub TheInventoryCalculationWritesItsVoucher()
+        Dim shown As String = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name = "frmZaiSwJidoTanaoroshiTsukiShitei" Then
+                                        TypeInto(Field(Of Control)(Field(Of Control)(f, "uclFromShoriTsuki"), "txtTsukiAppoint"), "4")
+                                        TypeInto(Field(Of Control)(Field(Of Control)(f, "uclToShoriTsuki"), "txtTsukiAppoint"), "4")
+                                    ElseIf f.Name = "frmZaiSwGenkaHiritsuShitei" Then
+                                        TypeInto(Field(Of Control)(f, "txtTokiGenkaHiritsu"), "70")
+                                    Else
+                                        Return False
+                                    End If
+                                    Field(Of Control)(f, "btnOK").Focus()
+                                    Application.DoEvents()
+                                    Field(Of Button)(f, "btnOK").PerformClick()
+                                    Return True
+                                End Function)
+        Try
+            Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku, Tekiyo) VALUES ('0001', 1, 99511, 0, '0', 1, @p0, 6, 300000, 1, 300000, 300000, N'仕入')", New Date(2026, 4, 10))
+            Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku, Tekiyo) VALUES ('0001', 1, 99512, 0, '0', 2, @p0, 1, 200000, 5, 200000, 200000, N'売上')", New Date(2026, 4, 20))
+            ' The last month processed (the month of the client's latest voucher, which the year's transfer records) is April.
+            ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "SaishuShoriTsukiToki", 4}, New Object() {"M_ZaiBasicInfo", "GenkaHiritsu", 0}},
+                               Sub() job.Run("mnuSwJidoTanaoroshiKeisan", Sub(screen)
+                                   shown = Field(Of MultiRowSheet)(screen, "dgdShohinTanaoroshiKeisan")(1, "Key14").Text
+                                   Field(Of Button)(screen, "btnBaseAffirmation").PerformClick()
+                                   Application.DoEvents()
+                               End Sub))
+            Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+            Assert.Equal("160,000", shown)
+            Assert.Equal({New Date(2026, 4, 30), 21, 23}, Voucher("SELECT DenpyoDate, KariKamokuNaibuID, KashiKamokuNaibuID FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND Kingaku = 160000"))
+        Finally
+            Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND (SerialNumber IN (99511, 99512) OR Kingaku = 160000)")
+        End Try
+    End Sub
+
+    ''' <summary>The cash book's May (the month selector's second month) and book 111 (taken when the box is left).</summary>
+    Private Shared Sub ChooseCashBook(book As Form)
+        ClickMay(book)
+        TypeInto(Field(Of Control)(book, "uclKamokuCode"), "111")
+        Field(Of Control)(book, "GetsujiSelector1").Focus()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Chooses May on the screen's month selector, unless the screen opened on a month (the one last chosen).</summary>
+    Private Shared Sub ClickMay(screen As Form)
+        Dim may As Control = screen.Controls.Find("Button2", True).Single()
+        If CInt(CallByName(Field(Of Object)(screen, "GetsujiSelector1"), "GetSelectedCount", CallType.Method)) > 0 Then Return
+        Cursor.Position = may.PointToScreen(New Point(may.Width \ 2, may.Height \ 2))
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, may.Width \ 2, may.Height \ 2, 0)
+        GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(may, New Object() {e})
+        GetType(Control).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(may, New Object() {e})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>The ledger's first voucher row: No., month, day, counter account, debit and credit.</summary>
+    Private Shared Function LedgerRow(ledger As Form) As String()
+        Dim sheet = Field(Of MultiRowSheet)(ledger, "dgdMotochoList")
+        For m As Integer = 0 To sheet.MaxMRows - 1
+            If sheet(m, 0, 0).Text <> "" Then Return {0, 2, 3, 4, 10, 11}.Select(Function(c) sheet(m, c, 0).Text).ToArray()
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>Presses the screen's 確認 and returns the screen it opened.</summary>
+    Private Shared Function Confirm(screen As Form) As Form
+        Dim before As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
+        Field(Of Button)(screen, "btnBaseAffirmation").PerformClick()
+        Application.DoEvents()
+        Return Application.OpenForms.Cast(Of Form)().Single(Function(f) Not before.Contains(f) AndAlso f.Visible AndAlso TypeOf f Is Jalnorex.Ixvorio.Zai.Fw.UI.frmZaiFwShiwakeInputBase)
+    End Function
+
+    ''' <summary>Clicks the item of the screen's menu bar and returns the screen it opened (Nothing for a dialog that closed).</summary>
+    Private Shared Function PressMenu(screen As Form, item As String) As Form
+        Dim before As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
+        Field(Of MenuItem)(screen.Menu, item).PerformClick()
+        Application.DoEvents()
+        Return Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) Not before.Contains(f) AndAlso Not f.IsDisposed AndAlso f.Visible)
+    End Function
+
+    ''' <summary>A control or member of the screen (or its part) by name, declared on it or a base class.</summary>
+    Private Shared Function Field(Of T)(owner As Object, name As String) As T
+        Dim type As Type = owner.GetType()
+        Const flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.DeclaredOnly
+        Do While type IsNot Nothing
+            Dim p As PropertyInfo = type.GetProperty(name, flags)
+            If p IsNot Nothing AndAlso p.GetIndexParameters().Length = 0 Then Return DirectCast(p.GetValue(owner), T)
+            Dim f As FieldInfo = type.GetField(name, flags)
+            If f IsNot Nothing Then Return DirectCast(f.GetValue(owner), T)
+            type = type.BaseType
+        Loop
+        Throw New ArgumentException(name)
+    End Function
+
+    ''' <summary>Types the text into the box as a user does (the box counts as edited).</summary>
+    Private Shared Sub TypeInto(c As Control, text As String)
+        c.Focus()
+        Application.DoEvents()
+        c.Text = text
+        Dim modified = c.GetType().GetProperty("Modified")
+        If modified IsNot Nothing AndAlso modified.CanWrite Then modified.SetValue(c, True)
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Sub Exec(sql As String, ParamArray values() As Object)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Using cmd As New SqlCommand(sql, con)
+                For i As Integer = 0 To values.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i.ToString(), values(i))
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>The first row the query reads, as date and two integers; Nothing when it reads none.</summary>
+    Private Shared Function Voucher(sql As String) As Object()
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Using r As SqlDataReader = New SqlCommand(sql, con).ExecuteReader()
+                If Not r.Read() Then Return Nothing
+                Return {CDate(r(0)), CInt(r(1)), CInt(r(2))}
+            End Using
+        End Using
+    End Function
+
+End Class
