@@ -782,10 +782,13 @@ Public Class ZaiFwConst
         ' Names the reports pass for these four colour categories: no category (Kara gets
         ' no colours at all), trial balances, analysis sheets, management sheets (budget,
         ' departments, projects, cash flow, sub-ledgers, special) and slips.
-        None = -1
         Non = -1
         Kara = -1
         Gt = 0
+        ' The report-style trial balance (063 ZaiGtHokokushikiShisanhyoOutputEdit) names it, and its detail
+        ' subreports (SubL/SubR, default category) take their colours from it, so it is the trial balances'
+        ' category of its siblings (Kanjoshiki, Y), not "no category".
+        None = 0
         Kanjoshiki = 0
         Chohyo = 0
         Form0301 = 0
@@ -1038,6 +1041,10 @@ Public Class ZaiFwConst
         ' The current fiscal year: CF balances (M_ZaiCFZaimuZandaka KiKbn "1"), month editors,
         ' and the consumption-tax form period.
         ToujitsuDenpyou = 1
+        ' The journal screens' month selector dates the current term's months by it (083
+        ' frmZaiSwShiwakeInputBase.7.vb GetGetsujiSelectorFromDate/ToDate: it gives the
+        ' calculation 1, the current year's months 1-13; any other term the next year's).
+        KESSAN_1KI = 1
         Ki1 = 1
         Fudosanchi = 1
         ' The next term (0): the widest tax-rate date (GetZeiritsuValidDate), a slip dated after
@@ -1056,9 +1063,6 @@ Public Class ZaiFwConst
         ' The month editors of the Hj totals: 翌期 (Chokugo, Jigyou) against 当期 (Tsuki).
         Chokugo = 0
         Jigyou = 0
-        ' The period the journal screens' month selector reads its dates in (083 frmZaiSwShiwakeInputBase
-        ' GetGetsujiSelectorFromDate passes 1 for it to GetTsukiFromDateDBLess, whose 1 is the current term).
-        KESSAN_1KI = 1
         ' The current term (1): a slip up to ToJigyoNendo, the check-period month editors and the
         ' error-check output kinds paired with Toki.
         GenKi = 1

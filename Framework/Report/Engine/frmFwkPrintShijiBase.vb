@@ -79,7 +79,15 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
             Print = Etc1
             Sel = Etc1
             Zasshi = Etc1
+            ''' <summary>出力指示の種類（PrintShijiShurui の値）: その他2</summary>
+            PrintShijiShurui = Etc2
             mSort = SortNo
+        End Enum
+
+        ''' <summary>帳票一覧の出力指示の種類（ColumnShurui.PrintShijiShurui の列の値）</summary>
+        Public Enum PrintShijiShurui
+            ''' <summary>レイアウト登録: 019 の履歴出力だけが読む値で、空の列が読む0とは別の値</summary>
+            LayoutRegister = 1
         End Enum
 
         ''' <summary>帳票一覧の列名（ColumnShurui の順）</summary>
@@ -386,9 +394,10 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
 
         ''' <summary>
         ''' 帳票グループコードの帳票一覧を読み、シートに並べる。
-        ''' 帳票名は帳票定義体名、部数は「その他1」に1部、他の部数の列は0。
+        ''' 帳票名は帳票定義体名、部数は「その他1」に1部、他の部数の列は0。読んだグループは GroupCode になります。
         ''' </summary>
         Public Sub GetReportList(ByVal groupCode As String())
+            Me.GroupCode = groupCode
             Dim codes As New ArrayList()
             If groupCode IsNot Nothing Then
                 codes.AddRange(groupCode)
@@ -504,16 +513,19 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
             End Set
         End Property
 
-        ''' <summary>帳票一覧の編集クラス名 className の行に、提出用・控用・事務所控・重面・その他1・その他2 の部数を設定します(行がなければ何もしません)</summary>
-        Public Sub SetBusu(ByVal className As String, ByVal teishutsu As Integer, ByVal hikae As Integer, ByVal jimushoHikae As Integer,
-                           ByVal jumen As Integer, ByVal etc1 As Integer, ByVal etc2 As Integer)
+        ''' <summary>
+        ''' 帳票一覧の編集クラス名 className の行に、提出用・控用・部数(その他1)・事務所控・重面・その他2 の部数を設定します
+        ''' (行がなければ何もしません)。3 番目は一覧の部数の列です(072 frmZaiShKeisanOutput が帳票ごとの部数をそこに渡します)
+        ''' </summary>
+        Public Sub SetBusu(ByVal className As String, ByVal teishutsu As Integer, ByVal hikae As Integer, ByVal busu As Integer,
+                           ByVal jimushoHikae As Integer, ByVal jumen As Integer, ByVal etc2 As Integer)
             Dim row As Integer = FindReportListRow(className)
             If row < 0 Then Return
             ReportListSheet(row, ColumnShurui.Teishutsu) = teishutsu
             ReportListSheet(row, ColumnShurui.Hikae) = hikae
+            ReportListSheet(row, ColumnShurui.Etc1) = busu
             ReportListSheet(row, ColumnShurui.JimushoHikae) = jimushoHikae
             ReportListSheet(row, ColumnShurui.Jumen) = jumen
-            ReportListSheet(row, ColumnShurui.Etc1) = etc1
             ReportListSheet(row, ColumnShurui.Etc2) = etc2
         End Sub
 

@@ -22,7 +22,7 @@ Namespace GrapeCity.Win.ElTabelle
 
         Protected Sub New()
             MyBase.New()
-            View = New DataGridView()
+            View = New GridView()
             View.VirtualMode = True
             View.Dock = DockStyle.Fill
             View.AllowUserToAddRows = False
@@ -38,6 +38,28 @@ Namespace GrapeCity.Win.ElTabelle
             Columns = New LineCollection(Of Column)(Me, Function() GridColumnCount())
             Rows = New LineCollection(Of Row)(Me, Function() GridRowCount())
         End Sub
+
+        ''' <summary>The view: a DataGridView that tells while it binds anew (it then picks its first cell itself).</summary>
+        Private Class GridView
+            Inherits DataGridView
+            Friend Rebinding As Boolean
+            Protected Overrides Sub OnHandleCreated(e As EventArgs)
+                Rebinding = True
+                Try
+                    MyBase.OnHandleCreated(e)
+                Finally
+                    Rebinding = False
+                End Try
+            End Sub
+            Protected Overrides Sub OnBindingContextChanged(e As EventArgs)
+                Rebinding = True
+                Try
+                    MyBase.OnBindingContextChanged(e)
+                Finally
+                    Rebinding = False
+                End Try
+            End Sub
+        End Class
 
         ''' <summary>Number of rows of the view</summary>
         Protected MustOverride Function GridRowCount() As Integer
@@ -240,6 +262,12 @@ Namespace GrapeCity.Win.ElTabelle
             Next
         End Sub
 
+        ''' <summary>The editor of a view cell: its own, else its column's or template's (none made for it)</summary>
+        Friend Function EditorAt(ByVal row As Integer, ByVal column As Integer) As Object
+            Dim c As Cell = FindCell(row, column)
+            Return If(If(c IsNot Nothing, c.OwnEditor, Nothing), DefaultEditor(row, column))
+        End Function
+
         Friend Overridable Function DefaultEditor(ByVal row As Integer, ByVal column As Integer) As Object
             Dim col As Column = Columns.Find(column)
             Return If(col Is Nothing, Nothing, col.Editor)
@@ -298,11 +326,25 @@ Namespace GrapeCity.Win.ElTabelle
             If col IsNot Nothing AndAlso col.Lock AndAlso EditType = EditType.Protect Then Return False
             If c IsNot Nothing AndAlso (Not c.Enabled OrElse (c.Lock AndAlso EditType <> EditType.Normal)) Then Return False
             If c IsNot Nothing AndAlso c.Lock Then Return False
-            Return True
+            If TypeOf EditorAt(row, column) Is Editors.ButtonEditor Then Return False
+            Return CanEnter(row, column)
+        End Function
+
+        ''' <summary>Whether a view cell can be made the current one by a move between cells (its column shown, the cell activatable)</summary>
+        Friend Overridable Function CanEnter(ByVal row As Integer, ByVal column As Integer) As Boolean
+            Dim c As Cell = FindCell(row, column)
+            Dim col As Column = Columns.Find(column)
+            Return View.Columns(column).Visible AndAlso (col Is Nothing OrElse col.CanActivate) AndAlso (c Is Nothing OrElse c.CanActivate)
         End Function
 
         Private Sub View_CellValueNeeded(sender As Object, e As DataGridViewCellValueEventArgs) Handles View.CellValueNeeded
             Dim c As Cell = FindCell(e.RowIndex, e.ColumnIndex)
+            Dim button As Editors.ButtonEditor = TryCast(EditorAt(e.RowIndex, e.ColumnIndex), Editors.ButtonEditor)
+            If button IsNot Nothing Then
+                ' a button cell shows its caption (or the text its caller gave it)
+                e.Value = If(c IsNot Nothing AndAlso c.Text <> "", c.Text, If(button.Caption, ""))
+                Return
+            End If
             If c Is Nothing Then Return
             If TypeOf c.Editor Is Editors.CheckBoxEditor Then
                 e.Value = If(c.Value Is Nothing OrElse IsDBNull(c.Value), "", If(CBool(c.Value), "■", "□"))
@@ -314,6 +356,17 @@ Namespace GrapeCity.Win.ElTabelle
         Private Sub View_CellValuePushed(sender As Object, e As DataGridViewCellValueEventArgs) Handles View.CellValuePushed
             Dim c As Cell = GetCell(e.RowIndex, e.ColumnIndex)
             Dim s As String = If(e.Value Is Nothing, "", e.Value.ToString())
+            Dim combo As Editors.ComboBoxEditor = TryCast(EditorAt(e.RowIndex, e.ColumnIndex), Editors.ComboBoxEditor)
+            If combo IsNot Nothing AndAlso s <> "" AndAlso Not combo.Items.Any(Function(i) i.Text = s) Then
+                ' a list cell takes the first item whose text begins with what was typed (a list that can't be
+                ' typed into keeps its value when none does)
+                Dim item As Editors.ComboItem = combo.Items.FirstOrDefault(Function(i) i.Text IsNot Nothing AndAlso i.Text.StartsWith(s.Trim(), StringComparison.Ordinal))
+                If item IsNot Nothing Then
+                    s = item.Text
+                ElseIf Not combo.Editable Then
+                    Return
+                End If
+            End If
             If TypeOf c.Editor Is Editors.NumberEditor Then
                 Dim d As Decimal
                 If s.Trim() = "" Then
@@ -371,8 +424,12 @@ Namespace GrapeCity.Win.ElTabelle
             If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then
                 Dim c As Cell = FindCell(e.RowIndex, e.ColumnIndex)
                 If c IsNot Nothing AndAlso TypeOf c.Editor Is Editors.CheckBoxEditor AndAlso IsEditable(e.RowIndex, e.ColumnIndex) Then
-                    c.Value = Not (c.Value IsNot Nothing AndAlso Not IsDBNull(c.Value) AndAlso CBool(c.Value))
+                    c.Value = Not (c.Value IsNot Nothing AndAlso Not IsDBNull(c.Value) AndAlso CStr(c.Value) <> "" AndAlso CBool(c.Value))
                     OnCellEdited(e.RowIndex, e.ColumnIndex)
+                    OnCheckChanged(e.RowIndex, e.ColumnIndex)
+                End If
+                If TypeOf EditorAt(e.RowIndex, e.ColumnIndex) Is Editors.ButtonEditor AndAlso (c Is Nothing OrElse c.Enabled) Then
+                    OnButtonClicked(e.RowIndex, e.ColumnIndex)
                 End If
                 OnGridCellClick(e.RowIndex, e.ColumnIndex, False)
             End If
@@ -385,13 +442,28 @@ Namespace GrapeCity.Win.ElTabelle
         End Sub
 
         Private Sub View_CurrentCellChanged(sender As Object, e As EventArgs) Handles View.CurrentCellChanged
-            ' the view sets its first cell itself while the grid is laid out (rows/template): not a move into a cell
-            If m_Moving OrElse m_Laying Then Return
+            ' the view sets its first cell itself while the grid is laid out (rows/template) and when it binds anew (its
+            ' handle created, its parent's binding context set: before the form's Load has run): not a move into a cell
+            If m_Moving OrElse m_Laying OrElse DirectCast(View, GridView).Rebinding Then Return
             Dim cur As DataGridViewCell = View.CurrentCell
             If cur Is Nothing Then Return
             If cur.RowIndex = m_LastRow AndAlso cur.ColumnIndex = m_LastColumn Then Return
+            ' nor is the first cell the view takes when its window is made, before the grid has had the focus
+            If m_LastRow < 0 AndAlso Not ContainsFocus Then
+                m_LastRow = cur.RowIndex : m_LastColumn = cur.ColumnIndex
+                Return
+            End If
             Dim oldRow As Integer = m_LastRow, oldColumn As Integer = m_LastColumn
-            If oldRow >= 0 AndAlso Not OnGridLeaveCell(oldRow, oldColumn, cur.RowIndex, cur.ColumnIndex) Then
+            ' while the grid tells that a cell is left, its active cell is still the one left (as the grid's own
+            ' LeaveCell handlers read it)
+            m_Leaving = oldRow >= 0
+            Dim left As Boolean
+            Try
+                left = oldRow < 0 OrElse OnGridLeaveCell(oldRow, oldColumn, cur.RowIndex, cur.ColumnIndex)
+            Finally
+                m_Leaving = False
+            End Try
+            If Not left Then
                 ' the caller cancelled leaving the cell: go back (after this event has finished)
                 Me.BeginInvoke(New Action(Sub() MoveTo(oldRow, oldColumn)))
                 Return
@@ -446,6 +518,12 @@ Namespace GrapeCity.Win.ElTabelle
         End Sub
 
         Protected Overridable Sub OnGridCellClick(ByVal row As Integer, ByVal column As Integer, ByVal doubleClick As Boolean)
+        End Sub
+        ''' <summary>The button of a button cell was pressed</summary>
+        Protected Overridable Sub OnButtonClicked(ByVal row As Integer, ByVal column As Integer)
+        End Sub
+        ''' <summary>The user switched a check box cell</summary>
+        Protected Overridable Sub OnCheckChanged(ByVal row As Integer, ByVal column As Integer)
         End Sub
         ''' <summary>The user dragged a column to a new width</summary>
         Protected Overridable Sub OnUserColumnResized(ByVal column As Integer, ByVal width As Integer)
@@ -508,14 +586,18 @@ Namespace GrapeCity.Win.ElTabelle
             m_LastRow = row : m_LastColumn = column
         End Sub
 
+        Private m_Leaving As Boolean
+
         Protected ReadOnly Property CurrentRow As Integer
             Get
+                If m_Leaving Then Return m_LastRow
                 Return If(View.CurrentCell Is Nothing, Math.Max(0, m_LastRow), View.CurrentCell.RowIndex)
             End Get
         End Property
 
         Protected ReadOnly Property CurrentColumn As Integer
             Get
+                If m_Leaving Then Return m_LastColumn
                 Return If(View.CurrentCell Is Nothing, Math.Max(0, m_LastColumn), View.CurrentCell.ColumnIndex)
             End Get
         End Property
@@ -585,8 +667,13 @@ Namespace GrapeCity.Win.ElTabelle
             Dim r As Integer = CurrentRow + rows
             Dim c As Integer = CurrentColumn + columns
             If wrap Then
-                If c >= View.ColumnCount Then c = 0 : r += 1
-                If c < 0 Then c = View.ColumnCount - 1 : r -= 1
+                ' a move from cell to cell passes over the cells it can't enter
+                For tries As Integer = 0 To View.ColumnCount * View.RowCount
+                    If c >= View.ColumnCount Then c = 0 : r += 1
+                    If c < 0 Then c = View.ColumnCount - 1 : r -= 1
+                    If r < 0 OrElse r >= View.RowCount OrElse CanEnter(r, c) Then Exit For
+                    c += Math.Sign(columns)
+                Next
             End If
             r = Math.Max(0, Math.Min(View.RowCount - 1, r))
             c = Math.Max(0, Math.Min(View.ColumnCount - 1, c))
@@ -633,6 +720,7 @@ Namespace GrapeCity.Win.ElTabelle
             RowHeaders = New HeaderArea() With {.Owner = Me}
             AddHandler View.RowHeaderMouseClick, Sub(s, e) RowHeaders.OnHeaderClick(New ClickEventArgs(New Position(-1, e.RowIndex)))
             AddHandler View.ColumnHeaderMouseClick, Sub(s, e) ColumnHeaders.OnHeaderClick(New ClickEventArgs(New Position(e.ColumnIndex, -1)))
+            AddHandler View.CellPainting, AddressOf PaintMerged
         End Sub
 
         Public ReadOnly Property ColumnHeaders As HeaderArea
@@ -735,16 +823,43 @@ Namespace GrapeCity.Win.ElTabelle
             End Set
         End Property
 
-        ''' <summary>Takes a range out of the merged ranges</summary>
+        ''' <summary>Takes the merged ranges that lie within a range out of the merged ranges</summary>
         Public Sub UnMerge(ByVal range As Range)
-            m_MergedRanges.RemoveAll(Function(m) m.LeftColumn = range.LeftColumn AndAlso m.TopRow = range.TopRow AndAlso m.RightColumn = range.RightColumn AndAlso m.BottomRow = range.BottomRow)
+            m_MergedRanges.RemoveAll(Function(m) m.LeftColumn >= range.LeftColumn AndAlso m.TopRow >= range.TopRow AndAlso m.RightColumn <= range.RightColumn AndAlso m.BottomRow <= range.BottomRow)
+            RefreshView()
         End Sub
 
         Private ReadOnly m_MergedRanges As New List(Of Range)()
 
-        ''' <summary>Merges a range of cells (kept in the list of merged ranges)</summary>
+        ''' <summary>Merges a range of cells (kept in the list of merged ranges; a one-row range is shown as one cell)</summary>
         Public Sub Merge(ByVal range As Range)
             m_MergedRanges.Add(range)
+            RefreshView()
+        End Sub
+
+        ''' <summary>Paints each cell of a merged one-row range as its part of one cell that shows the range's first cell</summary>
+        Private Sub PaintMerged(ByVal sender As Object, ByVal e As DataGridViewCellPaintingEventArgs)
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
+            Dim m As Range = m_MergedRanges.LastOrDefault(Function(r) r.TopRow = e.RowIndex AndAlso r.BottomRow = e.RowIndex AndAlso r.LeftColumn < r.RightColumn AndAlso r.LeftColumn <= e.ColumnIndex AndAlso e.ColumnIndex <= r.RightColumn)
+            If m Is Nothing Then Return
+            Dim bounds As Rectangle = e.CellBounds
+            For c As Integer = m.LeftColumn To Math.Min(m.RightColumn, View.ColumnCount - 1)
+                If c = e.ColumnIndex OrElse Not View.Columns(c).Visible Then Continue For
+                If c < e.ColumnIndex Then bounds.X -= View.Columns(c).Width
+                bounds.Width += View.Columns(c).Width
+            Next
+            Dim first As DataGridViewCell = View(m.LeftColumn, e.RowIndex)
+            Dim selected As Boolean = View.CurrentCell IsNot Nothing AndAlso View.CurrentCell.RowIndex = e.RowIndex AndAlso View.CurrentCell.ColumnIndex >= m.LeftColumn AndAlso View.CurrentCell.ColumnIndex <= m.RightColumn
+            e.Graphics.SetClip(e.CellBounds)
+            Using back As New SolidBrush(If(selected, e.CellStyle.SelectionBackColor, e.CellStyle.BackColor)), line As New Pen(View.GridColor)
+                e.Graphics.FillRectangle(back, bounds)
+                e.Graphics.DrawLine(line, bounds.Left, bounds.Bottom - 1, bounds.Right - 1, bounds.Bottom - 1)
+                e.Graphics.DrawLine(line, bounds.Right - 1, bounds.Top, bounds.Right - 1, bounds.Bottom - 1)
+            End Using
+            TextRenderer.DrawText(e.Graphics, Convert.ToString(first.FormattedValue), e.CellStyle.Font, bounds,
+                                  If(selected, e.CellStyle.SelectionForeColor, e.CellStyle.ForeColor), TextFormatFlags.VerticalCenter Or TextFormatFlags.Left Or TextFormatFlags.EndEllipsis)
+            e.Graphics.ResetClip()
+            e.Handled = True
         End Sub
 
         ''' <summary>Whether locked cells are protected from editing</summary>
@@ -906,7 +1021,7 @@ Namespace GrapeCity.Win.ElTabelle
                 Case ElTabelle.KeyAction.PreviousRow : MoveBy(-1, 0, False)
                 Case ElTabelle.KeyAction.NextColumn : MoveBy(0, 1, False)
                 Case ElTabelle.KeyAction.PreviousColumn : MoveBy(0, -1, False)
-                Case ElTabelle.KeyAction.ForwardCell : MoveBy(0, 1, True)
+                Case ElTabelle.KeyAction.ForwardCell, ElTabelle.KeyAction.Return : MoveBy(0, 1, True)
                 Case ElTabelle.KeyAction.BackwardCell : MoveBy(0, -1, True)
                 Case ElTabelle.KeyAction.EndEdit : EditState = False
                 Case ElTabelle.KeyAction.BeginEdit : EditState = True
@@ -1004,6 +1119,14 @@ Namespace GrapeCity.Win.ElTabelle
             If doubleClick Then RaiseEvent CellDoubleClick(Me, e) Else RaiseEvent CellClick(Me, e)
         End Sub
 
+        Protected Overrides Sub OnButtonClicked(row As Integer, column As Integer)
+            RaiseEvent CellNotify(Me, New CellNotifyEventArgs(New Position(column, row), CellNotifyEvents.ButtonClicked))
+        End Sub
+
+        Protected Overrides Sub OnCheckChanged(row As Integer, column As Integer)
+            RaiseEvent CellNotify(Me, New CellNotifyEventArgs(New Position(column, row), CellNotifyEvents.CheckedChanged))
+        End Sub
+
         Protected Overrides Function OnGridLeaveCell(row As Integer, column As Integer, newRow As Integer, newColumn As Integer) As Boolean
             Dim e As New LeaveCellEventArgs(New Position(column, row), New Position(newColumn, newRow), MoveStatus.OnChanged)
             RaiseEvent LeaveCell(Me, e)
@@ -1028,6 +1151,11 @@ Namespace GrapeCity.Win.ElTabelle
         Protected Overrides Sub OnCellEdited(row As Integer, column As Integer)
             Rows(row).Modified = True
             RaiseEvent CellNotify(Me, New CellNotifyEventArgs(New Position(column, row), CellNotifyEvents.DataValueChanged))
+            ' a check box or list cell also notifies the change of its editor's value
+            Dim editor As Object = EditorAt(row, column)
+            If TypeOf editor Is Editors.CheckBoxEditor OrElse TypeOf editor Is Editors.ComboBoxEditor Then
+                RaiseEvent CellNotify(Me, New CellNotifyEventArgs(New Position(column, row), CellNotifyEvents.ValueChanged))
+            End If
             RaiseEvent ValueChanged(Me, New ValueChangedEventArgs() With {.Position = New Position(column, row)})
         End Sub
 
@@ -1244,6 +1372,7 @@ Namespace GrapeCity.Win.ElTabelle
                 Dim c As New TCell() With {.GridRow = kv.Value.GridRow, .GridColumn = kv.Value.GridColumn}
                 Dim ed As ICloneable = TryCast(kv.Value.Editor, ICloneable)
                 c.Caption = TryCast(kv.Value, TCell)?.Caption
+                c.Value = kv.Value.Value
                 c.Editor = If(ed Is Nothing, kv.Value.Editor, ed.Clone())
                 c.BackColor = kv.Value.BackColor : c.ForeColor = kv.Value.ForeColor : c.Lock = kv.Value.Lock
                 c.DataField = kv.Value.DataField : c.Enabled = kv.Value.Enabled
@@ -1527,6 +1656,11 @@ Namespace GrapeCity.Win.ElTabelle
             Return MyBase.DefaultEditor(row, column)
         End Function
 
+        Friend Overrides Function CanEnter(ByVal row As Integer, ByVal column As Integer) As Boolean
+            Dim t As Cell = m_Template.Cells.FindTemplateCell(row Mod RowsPerMRow, column)
+            Return MyBase.CanEnter(row, column) AndAlso (t Is Nothing OrElse t.CanActivate)
+        End Function
+
         <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
         Public Property Template As Template
             Get
@@ -1743,6 +1877,7 @@ Namespace GrapeCity.Win.ElTabelle
                 Case MKeyAction.Down : MoveBy(1, 0, False)
                 Case MKeyAction.Left : MoveBy(0, -1, False)
                 Case MKeyAction.Right : MoveBy(0, 1, False)
+                Case MKeyAction.RightCell : MoveBy(0, 1, True)
                 Case MKeyAction.NextCell, MKeyAction.MTabNext, MKeyAction.Tab : MoveBy(0, 1, True)
                 Case MKeyAction.NextColumn : MoveBy(0, 1, False)
                 Case MKeyAction.RightMargin : MoveBy(0, GridColumnCount(), False)
@@ -1789,24 +1924,64 @@ Namespace GrapeCity.Win.ElTabelle
                     view = ds.Tables(0).DefaultView
                 End If
             End If
+            ' a bound grid follows its rows: added, removed or reordered records fill it again, a record changed in
+            ' code fills its own row once the change is over (one the sheet is editing then keeps its edit)
+            If view IsNot m_BoundView Then
+                If m_BoundView IsNot Nothing Then RemoveHandler m_BoundView.ListChanged, AddressOf BoundView_ListChanged
+                m_BoundView = view
+                If view IsNot Nothing Then AddHandler view.ListChanged, AddressOf BoundView_ListChanged
+            End If
             If view Is Nothing Then Return
             ClearCells()
             m_MaxMRows = view.Count
             For i As Integer = 0 To view.Count - 1
-                For Each col As System.Data.DataColumn In view.Table.Columns
-                    Dim v As Object = view(i)(col.ColumnName)
-                    ' the cell whose DataField names the column, else the cell of that name
-                    Dim p As Point = m_Template.Cells.GetDataFieldIndex(col.ColumnName)
-                    Dim cell As MCell = If(p.X >= 0, Item(i, p.X, p.Y), Item(i, col.ColumnName))
-                    cell.Value = If(IsDBNull(v), Nothing, v)
-                Next
+                FillRecord(view, i)
             Next
             ApplyLayout()
+        End Sub
+
+        Private m_BoundView As System.Data.DataView
+
+        Private Sub FillRecord(ByVal view As System.Data.DataView, ByVal i As Integer)
+            ' a template that binds its cells by DataField shows those alone; one that binds none takes a cell per column
+            Dim bound As Boolean = False
+            For Each c As System.Data.DataColumn In view.Table.Columns
+                If m_Template.Cells.GetDataFieldIndex(c.ColumnName).X >= 0 Then bound = True
+            Next
+            For Each col As System.Data.DataColumn In view.Table.Columns
+                Dim v As Object = view(i)(col.ColumnName)
+                ' the cell whose DataField names the column, else the cell of that name
+                Dim p As Point = m_Template.Cells.GetDataFieldIndex(col.ColumnName)
+                If p.X < 0 AndAlso bound AndAlso Not m_Template.Cells.HasKey(col.ColumnName) Then Continue For
+                Dim cell As MCell = If(p.X >= 0, Item(i, p.X, p.Y), Item(i, col.ColumnName))
+                cell.Value = If(IsDBNull(v), Nothing, v)
+            Next
+        End Sub
+
+        Private Sub BoundView_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+            If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded OrElse e.ListChangedType = System.ComponentModel.ListChangedType.ItemDeleted OrElse
+                   e.ListChangedType = System.ComponentModel.ListChangedType.ItemMoved OrElse e.ListChangedType = System.ComponentModel.ListChangedType.Reset Then
+                FillFromSource()
+            ElseIf e.ListChangedType = System.ComponentModel.ListChangedType.ItemChanged AndAlso Me.IsHandleCreated Then
+                ' once the change is over (a caller writing a row's cells back one by one keeps the ones not written yet)
+                Dim view As System.Data.DataView = m_BoundView, index As Integer = e.NewIndex
+                Me.BeginInvoke(New Action(Sub()
+                                              If view Is m_BoundView AndAlso Not EditState AndAlso index >= 0 AndAlso index < m_MaxMRows AndAlso index < view.Count Then FillRecord(view, index)
+                                          End Sub))
+            End If
         End Sub
 
         Protected Overrides Sub OnGridCellClick(row As Integer, column As Integer, doubleClick As Boolean)
             Dim e As New MClickEventArgs(ToMPosition(row, column))
             If doubleClick Then RaiseEvent CellDoubleClick(Me, e) Else RaiseEvent CellClick(Me, e)
+        End Sub
+
+        Protected Overrides Sub OnButtonClicked(row As Integer, column As Integer)
+            RaiseEvent CellNotify(Me, New MCellNotifyEventArgs(ToMPosition(row, column), CellNotifyEvents.ButtonClicked))
+        End Sub
+
+        Protected Overrides Sub OnCheckChanged(row As Integer, column As Integer)
+            RaiseEvent CellNotify(Me, New MCellNotifyEventArgs(ToMPosition(row, column), CellNotifyEvents.CheckedChanged))
         End Sub
 
         Protected Overrides Function OnGridLeaveCell(row As Integer, column As Integer, newRow As Integer, newColumn As Integer) As Boolean

@@ -1,0 +1,230 @@
+Imports System.Data.SqlClient
+Imports Jalnorex.Ixvorio.Framework.Data
+Imports Jalnorex.Ixvorio.Framework.DataAccess
+Imports Jalnorex.Ixvorio.Framework.UI
+Imports Jalnorex.Ixvorio.Zai.Fw.DataAccess
+Imports Jalnorex.Ixvorio.Zai.Sw.Data
+Imports Jalnorex.Ixvorio.Zai.Sw.DataAccess
+
+''' <summary>
+''' The journal jobs of page 02 (仕訳入力・月次処理), each pressed on its own menu button: the journal entry (31) of a typed
+''' voucher, the daily totals (37) recounted for a typed day, the distributed-input reflection (39) posting the chosen
+''' user's pending vouchers, and the machine setting (41), whose screen no part holds.
+''' </summary>
+<Collection("Database")>
+Public Class J02SwJobTests
+
+    ''' <summary>Types the text into the field as a user does (the box counts as edited); leaving it validates it.</summary>
+    Friend Shared Sub TypeInto(c As Control, text As String)
+        c.Focus()
+        Application.DoEvents()
+        c.Text = text
+        Dim modified = c.GetType().GetProperty("Modified")
+        If modified IsNot Nothing AndAlso modified.CanWrite Then modified.SetValue(c, True)
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' 02-31: with April chosen on the month selector, a voucher typed into the input area (No. 77, 4/10, 普通預金 131 to
+    ''' 売上高 511, 120,000 at the credit side's 10% outside tax) shows its tax 12,000; 確認 (F10) puts it into the list above
+    ''' (No., accounts, amount and tax), and 伝票番号 (F11) with its number typed brings it back into the input area. Closing the
+    ''' screen saves it with its tax and leaves no client lock.
+    ''' </summary>
+    <Fact>
+    Public Sub AVoucherTypedIsListedFoundAndSavedWithItsTax()
+        Dim typedTax As String = Nothing, listed As String = Nothing, found As String = Nothing
+        Dim saved As New List(Of String)()
+        Dim locksLeft As Integer
+        Dim job As New BMenuJob(Function(f)
+                                    If TypeOf f Is Jalnorex.Ixvorio.Zai.Sw.UI.frmZaiSwDenpyoNumberSearch Then
+                                        TypeInto(f.Controls.Find("txtDenpyoNumber", True).Single(), "77")
+                                        DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
+                                        Return True
+                                    End If
+                                    Return False
+                                End Function)
+        Try
+            job.Run("mnuSwShiwakeInput", Sub(screen)
+                                             ' April, unless the screen opened on it (a month holding vouchers is chosen at the start;
+                                             ' pressing the only chosen month again would let it go).
+                                             Dim selector = screen.Controls.Find("GetsujiSelector1", True).Single()
+                                             If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then
+                                                 ClickMonth(screen.Controls.Find("Button1", True).Single())
+                                             End If
+                                             For Each typed In {({"txtDenpyoNumber", "77"}), ({"txtDenpyoDateMonth", "4"}), ({"txtDenpyoDateDay", "10"}),
+                                                                ({"uclKariKamokuCode", "131"}), ({"uclKashiKamokuCode", "511"}), ({"txtKingaku", "120000"})}
+                                                 TypeInto(screen.Controls.Find(typed(0), True).Single(), typed(1))
+                                             Next
+                                             screen.Controls.Find("uclTekiyo", True).Single().Focus()
+                                             Application.DoEvents()
+                                             typedTax = screen.Controls.Find("txtShohizeigaku", True).Single().Text
+                                             BMenuJob.Press(screen, 10)
+                                             Dim list = DirectCast(screen.Controls.Find("dgdShiwakeDenpyo", True).Single(), GrapeCity.Win.ElTabelle.MultiRowSheet)
+                                             For r As Integer = 0 To list.MaxMRows - 1
+                                                 If list(r, 4, 0).Text = "77" Then
+                                                     listed = String.Join(" ", list(r, 7, 0).Text, list(r, 12, 0).Text, list(r, 16, 0).Text, list(r, 17, 2).Text)
+                                                 End If
+                                             Next
+                                             BMenuJob.Press(screen, 11)
+                                             found = String.Join(" ", {"txtDenpyoNumber", "uclKariKamokuCode", "uclKashiKamokuCode", "txtKingaku", "txtShohizeigaku"}.
+                                                                      Select(Function(n) screen.Controls.Find(n, True).Single().Text))
+                                         End Sub)
+        Finally
+            Using con As SqlConnection = Connection.Create("Pap05DB")
+                con.Open()
+                Using cmd As New SqlCommand("SELECT DenpyoDate, KariKamokuNaibuID, KashiKamokuNaibuID, Kingaku, KashiKariUkeShohizei FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND DenpyoNumber = 77 AND Kingaku = 120000 AND DeleteKbn = 0", con)
+                    Using r = cmd.ExecuteReader()
+                        While r.Read()
+                            saved.Add(String.Format("{0:yyyy-MM-dd} {1} {2} {3:0} {4:0}", r(0), r(1), r(2), r(3), r(4)))
+                        End While
+                    End Using
+                End Using
+                locksLeft = CInt(New SqlCommand("SELECT COUNT(*) FROM T_FwkExclusion WHERE JimushoID = '0001' AND NaibuID = 1 AND DetailesFuncID = 'ZaiF'", con).ExecuteScalar())
+                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND DenpyoNumber = 77 AND Kingaku = 120000")
+                J02GtOutputJobTests.Exec(con, "DELETE FROM T_ZaiShiwakeDenpyoTemp WHERE JimushoID = '0001' AND NaibuID = 1 AND DenpyoNumber = 77 AND Kingaku = 120000")
+                J02GtOutputJobTests.Exec(con, "DELETE FROM T_FwkExclusion WHERE JimushoID = '0001' AND NaibuID = 1 AND DetailesFuncID = 'ZaiF'")
+            End Using
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("12,000", typedTax)
+        Assert.Equal("131 511 120,000 12,000", listed)
+        Assert.Equal("77 131 511 120,000 12,000", found)
+        Assert.Equal({"2026-04-10 2 5 120000 12000"}, saved)
+        Assert.Equal(0, locksLeft)
+    End Sub
+
+    ''' <summary>A left click on a month of the month selector, with the pointer over it (the selector reads the pointer).</summary>
+    Private Shared Sub ClickMonth(month As Control)
+        Cursor.Position = month.PointToScreen(New System.Drawing.Point(month.Width \ 2, month.Height \ 2))
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, month.Width \ 2, month.Height \ 2, 0)
+        For Each handler As String In {"OnMouseDown", "OnMouseUp"}
+            GetType(Control).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(month, New Object() {e})
+        Next
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' 02-37: with 27 May typed and 再集計 pressed, the grid lists the accounts with the day's voucher (普通預金 6,543 to
+    ''' 現金, the test's own) in the debit column of 131 and the credit column of 111.
+    ''' </summary>
+    <Fact>
+    Public Sub DailyTotalsRecountTheTypedDay()
+        Dim debit As String = Nothing, credit As String = Nothing, header As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                J02GtOutputJobTests.Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, Kingaku, Tekiyo) " &
+                                              "VALUES ('0001', 1, 99022, 0, '0', @p0, 2, 0, 6543, 6543, 1, 0, 6543, 6543, 6543, N'nikkei')", New Date(2026, 5, 27))
+                job.Run("mnuSwNikkeiHyo", Sub(screen)
+                                              TypeInto(screen.Controls.Find("txtTsuki", True).Single(), "5")
+                                              TypeInto(screen.Controls.Find("txtDay", True).Single(), "27")
+                                              DirectCast(screen.Controls.Find("btnReCalc", True).Single(), Button).PerformClick()
+                                              Application.DoEvents()
+                                              Dim sheet = DirectCast(screen.Controls.Find("dgdNikkeiHyo", True).Single(), JalnorexMultiRowSheetEx)
+                                              header = sheet.Template.ColumnHeaders(3, 0).Text
+                                              For r As Integer = 0 To sheet.MaxMRows - 1
+                                                  If sheet(r, 0, 0).Text = "131" Then debit = sheet(r, 3, 0).Text
+                                                  If sheet(r, 0, 0).Text = "111" Then credit = sheet(r, 4, 0).Text
+                                              Next
+                                          End Sub)
+            Finally
+                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99022")
+            End Try
+        End Using
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("借方", header)
+        Assert.Equal("6,543", debit)
+        Assert.Equal("6,543", credit)
+    End Sub
+
+    ''' <summary>
+    ''' 02-39: the list shows each user with vouchers entered apart (two users of the test's own, February 2027); with the
+    ''' first user's row chosen, F10 (and Yes) posts only that user's voucher to the journal.
+    ''' </summary>
+    <Fact>
+    Public Sub ReflectionPostsTheChosenUsersVouchers()
+        ' Two users of the office signed in on other machines (the menu drops entries of users not signed in).
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            For Each user As String In {"j02user1", "j02user2"}
+                J02GtOutputJobTests.Exec(con, "INSERT INTO M_FwkUser (UserID, UserName, UserNameRyakusyo, ZaiUserSetteiMenuKbn, JimushoID, LastUpdateUserID, LastUpdateTime) VALUES (@p0, @p0, @p0, '0', '0001', 'zai01', '2026-04-01')", user)
+                J02GtOutputJobTests.Exec(con, "INSERT INTO T_FwkLoginUser (JimushoID, UserID, LastUpdateUserID, LastUpdateTime) VALUES ('0001', @p0, @p0, '2026-04-01')", user)
+            Next
+        End Using
+        Enter("j02user1", 1111)
+        Enter("j02user2", 2222)
+        Dim listed As New List(Of String)()
+        Dim job As New BMenuJob(Function(f) False)
+        Dim posted As Integer, pending As Integer
+        Try
+            job.Run("mnuSwBunsanHanneiShori", Sub(screen)
+                                                  Dim sheet = DirectCast(screen.Controls.Find("dgdShiwakeDenpyoTemp", True).Single(), JalnorexMultiRowSheetEx)
+                                                  For r As Integer = 0 To sheet.MaxMRows - 1
+                                                      listed.Add(sheet(r, 0, 0).Text & " " & sheet(r, 1, 0).Text)
+                                                  Next
+                                                  Dim mine As Integer = listed.FindIndex(Function(l) l.StartsWith("j02user1"))
+                                                  If mine >= 0 Then sheet.ActivePosition = New GrapeCity.Win.ElTabelle.MPosition(mine, 0, 0)
+                                                  Application.DoEvents()
+                                                  BMenuJob.Press(screen, 10)
+                                              End Sub)
+            Using con As SqlConnection = Connection.Create("Pap05DB")
+                con.Open()
+                posted = CInt(New SqlCommand("SELECT COUNT(*) FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND Kingaku = 1111 AND DenpyoDate >= '2027-02-01'", con).ExecuteScalar())
+            End Using
+            pending = New ZaiBunsanControlDac().AbnormalEndRestore(Context("zai01"), "j02user2", 0).Tables(0).Rows.Count
+        Finally
+            Using con As SqlConnection = Connection.Create("Pap05DB")
+                con.Open()
+                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND Kingaku IN (1111, 2222) AND DenpyoDate >= '2027-02-01'")
+                J02GtOutputJobTests.Exec(con, "DELETE FROM T_ZaiShiwakeDenpyoTemp WHERE JimushoID = '0001' AND NaibuID = 1 AND Kingaku IN (1111, 2222)")
+                J02GtOutputJobTests.Exec(con, "DELETE FROM T_FwkLoginUser WHERE JimushoID = '0001' AND UserID IN ('j02user1', 'j02user2')")
+                J02GtOutputJobTests.Exec(con, "DELETE FROM M_FwkUser WHERE JimushoID = '0001' AND UserID IN ('j02user1', 'j02user2')")
+            End Using
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Contains(listed, Function(l) l.StartsWith("j02user1") AndAlso l.EndsWith(" 1"))
+        Assert.Contains(listed, Function(l) l.StartsWith("j02user2"))
+        Assert.Equal(1, posted)
+        Assert.Equal(1, pending)
+    End Sub
+
+    ''' <summary>02-41: the machine setting's screen stands in no part; the press gives the program's own answer, no error.</summary>
+    <Fact>
+    Public Sub MachineSettingSaysItsScreenIsAbsent()
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuCmmMachineSetting", Sub(screen)
+                                        End Sub)
+        Assert.DoesNotContain(job.Errors, Function(e) e.Contains("Exception"))
+        Assert.Contains(job.Messages, Function(m) m.Contains("画面 frmCmmMachineSetting を開けません。"))
+    End Sub
+
+    Private Shared Function Context(ByVal userID As String) As UserContextData
+        Dim user As New UserContextData() With {.JimushoID = "0001", .SubSystemID = "Zai"}
+        user.User.UserID = userID
+        user.Komonsaki.NaibuID = 1
+        user.Komonsaki.FromJigyoNendo = New Date(2026, 4, 1)
+        user.Komonsaki.ToJigyoNendo = New Date(2027, 3, 31)
+        Return user
+    End Function
+
+    ''' <summary>A voucher the user entered apart (distributed input), through the program's entry DAC.</summary>
+    Private Shared Sub Enter(ByVal userID As String, ByVal kingaku As Decimal)
+        Dim entry As New ZaiSwTempResultData()
+        Dim row = entry.ZaiShiwakeDenpyoTemp.T_ZaiShiwakeDenpyoTemp.NewT_ZaiShiwakeDenpyoTempRow()
+        row.JimushoID = "0001"
+        row.NaibuID = 1
+        row.DenpyoKanriNumber = -1
+        row.DeleteKbn = False
+        row.KessanKbn = "0"
+        row.DenpyoDate = New Date(2027, 2, 15)
+        row.KariKamokuNaibuID = 6
+        row.KashiKamokuNaibuID = 1
+        row.Kingaku = kingaku
+        row.SakuseiKbn = "1"
+        row.KakuteiKbn = "1"
+        entry.ZaiShiwakeDenpyoTemp.T_ZaiShiwakeDenpyoTemp.AddT_ZaiShiwakeDenpyoTempRow(row)
+        Call New ZaiSwTempResultDac().WriteData(Context(userID), entry)
+    End Sub
+
+End Class
