@@ -1,0 +1,56 @@
+Imports System.Data.SqlClient
+Imports Jalnorex.Ixvorio.Framework.DataAccess
+Imports Jalnorex.Ixvorio.Framework.UI
+
+''' <summary>
+''' The jobs of page 06 (経営分析資料出力処理), each pressed on its own menu button as its user does.
+''' </summary>
+<Collection("Database")>
+Public Class J06KbJobTests
+
+    ''' <summary>
+    ''' 06-31 固定費比率: the list shows the client's expense accounts (仕入高 611, 支払手数料 741) with their ratios; the
+    ''' account code 741 typed into 科目コード takes the cursor to its current-term ratio, 40 typed there and 確認 saves it,
+    ''' and the screen opened again shows it.
+    ''' </summary>
+    <Fact>
+    Public Sub FixedCostRatioTypedIsSavedAndShownAgain()
+        Dim listed As New List(Of String)()
+        Dim cursorAt As String = Nothing, shownAgain As String = Nothing
+        Dim stored As Decimal = -1
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            job.Run("mnuKbKoteihiHiritsuInput", Sub(screen)
+                                                     Dim sheet = DirectCast(screen.Controls.Find("dgdKoteihiHiritsuInfo", True).Single(), JalnorexMultiRowSheetEx)
+                                                     For r As Integer = 0 To sheet.MaxMRows - 1
+                                                         listed.Add(sheet(r, 0, 0).Text & " " & sheet(r, 1, 0).Text)
+                                                     Next
+                                                     J02SwJobTests.TypeInto(screen.Controls.Find("uclAtamadashiKamokuCode", True).Single(), "741")
+                                                     screen.Controls.Find("optCursorIdoSettei0", True).Single().Focus()
+                                                     Application.DoEvents()
+                                                     Dim at = sheet.ActivePosition
+                                                     cursorAt = sheet(at.MRow, 0, 0).Text & " column " & at.Column
+                                                     sheet(at.MRow, at.Column, at.Row).Value = 40
+                                                     DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                                     Application.DoEvents()
+                                                     Dim again As Form = job.Open("mnuKbKoteihiHiritsuInput")
+                                                     Dim sheetAgain = DirectCast(again.Controls.Find("dgdKoteihiHiritsuInfo", True).Single(), JalnorexMultiRowSheetEx)
+                                                     For r As Integer = 0 To sheetAgain.MaxMRows - 1
+                                                         If sheetAgain(r, 0, 0).Text = "741" Then shownAgain = sheetAgain(r, 2, 0).Text
+                                                     Next
+                                                 End Sub)
+        Finally
+            Using con As SqlConnection = Connection.Create("Pap05DB")
+                con.Open()
+                stored = CDec(New SqlCommand("SELECT KoteihiHiritsu FROM M_ZaiKoteihiHiritsu WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuCode = 741 AND KiKbn = '1'", con).ExecuteScalar())
+                J02GtOutputJobTests.Exec(con, "UPDATE M_ZaiKoteihiHiritsu SET KoteihiHiritsu = 0 WHERE JimushoID = '0001' AND NaibuID = 1")
+            End Using
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal({"611 仕入高", "741 支払手数料"}, listed)
+        Assert.Equal("741 column 2", cursorAt)
+        Assert.Equal(40D, stored)
+        Assert.Equal("40", shownAgain)
+    End Sub
+
+End Class
