@@ -281,7 +281,7 @@ CREATE TABLE [M_CmmTorihikisaki] (
     CONSTRAINT [PK_M_CmmTorihikisaki] PRIMARY KEY ([JimushoID], [NaibuID], [InputNumber])
 );
 
--- M_CmmZaiKomonsakiBumonInfo: typed DataSet CZaiBumonHaifuShukeiOutputData.Designer.vb
+-- M_CmmZaiKomonsakiBumonInfo: typed DataSet CmmZaiKomonsakiBumonInfoData.Designer.vb (the department master; the report set of the same table name adds its own amount columns)
 CREATE TABLE [M_CmmZaiKomonsakiBumonInfo] (
     [BumonCode] nvarchar(20) NULL,
     [KyotsuhiBumon] nvarchar(100) NULL,
@@ -297,19 +297,6 @@ CREATE TABLE [M_CmmZaiKomonsakiBumonInfo] (
     [Furigana] nvarchar(100) NULL,
     [HaifuGakuKbn] nvarchar(2) NULL,
     [ProjectHaifuKijunCode] nvarchar(20) NULL,
-    [KamokuName] nvarchar(100) NULL,
-    [TogetsuKingaku1] nvarchar(100) NULL,
-    [RuikeiKingaku1] decimal(15,0) NULL,
-    [TogetsuKingaku2] nvarchar(100) NULL,
-    [RuikeiKingaku2] decimal(15,0) NULL,
-    [TogetsuKingaku3] nvarchar(100) NULL,
-    [RuikeiKingaku3] decimal(15,0) NULL,
-    [TogetsuKingaku4] nvarchar(100) NULL,
-    [RuikeiKingaku4] decimal(15,0) NULL,
-    [TogetsuKingaku5] nvarchar(100) NULL,
-    [RuikeiKingaku5] decimal(15,0) NULL,
-    [TogetsuKingaku6] nvarchar(100) NULL,
-    [RuikeiKingaku6] decimal(15,0) NULL,
     [MasterKbn] nvarchar(2) NULL,
     [TimeStampDate] datetime NULL,
     [ActionKbn] nvarchar(2) NULL,
@@ -426,7 +413,7 @@ CREATE TABLE [M_FwkKomonsakiValue] (
 
 -- M_FwkMessage: columns from the SQL of FwkSettingDac.vb
 CREATE TABLE [M_FwkMessage] (
-    [MessageID] nvarchar(20) NULL,
+    [MessageID] nvarchar(100) NULL,
     [MessageTitle] nvarchar(100) NULL,
     [MessageContents] nvarchar(400) NULL,
     [RowVersion] timestamp,
@@ -434,16 +421,10 @@ CREATE TABLE [M_FwkMessage] (
     [LastUpdateTime] datetime NULL
 );
 
--- M_FwkMessageInfo: columns from the SQL of ZaiSpShiwakeDataImportResultDac.vb (037); the same
--- message master as M_FwkMessage above, under the name the project's own SQL reads
-CREATE TABLE [M_FwkMessageInfo] (
-    [MessageID] nvarchar(20) NULL,
-    [MessageTitle] nvarchar(100) NULL,
-    [MessageContents] nvarchar(400) NULL,
-    [RowVersion] timestamp,
-    [LastUpdateUserID] nvarchar(20) NULL,
-    [LastUpdateTime] datetime NULL
-);
+-- M_FwkMessageInfo: the message master M_FwkMessage above, under the name the SQL of
+-- ZaiSpShiwakeDataImportResultDac.vb (037) reads
+CREATE VIEW M_FwkMessageInfo AS
+SELECT MessageID, MessageTitle, MessageContents FROM M_FwkMessage;
 
 -- M_FwkOptionLicence: columns from the SQL of FwkSettingDac.vb
 CREATE TABLE [M_FwkOptionLicence] (
@@ -2436,7 +2417,7 @@ CREATE TABLE [M_ZaiFintechMappingBankFile] (
     [SeikyuKbn] nvarchar(2) NULL,
     [Renban] int NULL,
     [DataType] nvarchar(2) NULL,
-    [InOutKbn] bit NULL,
+    [InOutKbn] nvarchar(2) NULL,
     [Summary] nvarchar(100) NULL,
     [SummaryConditions] nvarchar(100) NULL,
     [Tekiyo] nvarchar(100) NULL,
