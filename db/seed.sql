@@ -1369,10 +1369,9 @@ INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, 
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'ShohinKishuTanaoroshidaka', N'KS', N'0', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'ShohinKimatsuTanaoroshidaka', N'KM', N'0', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiShohinUriageKamoku (JimushoID, NaibuID, ShohinUriageKamokuNaibuID, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 5, N'zai01', N'2026-04-01');
--- its purchases: the purchases account 611 under the element RangeShiiredaka (GetTableData's default purchases range; the
--- head is none of the consumption-tax, balance-list or revenue heads, so 611 pairs as before)
-UPDATE M_ZaiKanjoKamoku SET YosoKbn = N'SI' WHERE JimushoID = N'0001' AND NaibuID = 1 AND KamokuNaibuID = 6;
-INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeShiiredaka', N'SI', N'0', N'zai01', N'2026-04-01');
+-- its purchases: the purchases account 611 under the element RangeShiiredaka (GetTableData's default purchases range),
+-- by 611's own head 51, which the consumption-tax summary reads as a number
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeShiiredaka', N'51', N'0', N'zai01', N'2026-04-01');
 
 -- the same lines for report 1, the statements of the month-by-month and two-period outputs (046 ZaiGtRengetsuTaishaku /
 -- RengetsuSonneki / NikiHikakuShisanhyo OutputCreateLogic read report 1); and both reports' lines in the tables the

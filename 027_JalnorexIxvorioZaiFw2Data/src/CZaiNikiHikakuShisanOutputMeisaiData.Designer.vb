@@ -624,7 +624,7 @@ Partial Public Class CZaiNikiHikakuShisanOutputMeisaiData
             MyBase.Columns.Add(Me.columnHojoName)
             Me.columnKakko2 = New Global.System.Data.DataColumn("Kakko2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKakko2)
-            Me.columnKamokuCode = New Global.System.Data.DataColumn("KamokuCode", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKamokuCode = New Global.System.Data.DataColumn("KamokuCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamokuCode)
             Me.columnHojoCode = New Global.System.Data.DataColumn("HojoCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHojoCode)
@@ -1015,10 +1015,10 @@ Partial Public Class CZaiNikiHikakuShisanOutputMeisaiData
             End Set
         End Property
         
-        Public Property KamokuCode() As Integer
+        Public Property KamokuCode() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiNikiHikakuShisanOutputMeisai.KamokuCodeColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiNikiHikakuShisanOutputMeisai.KamokuCodeColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiNikiHikakuShisanOutputMeisai' にある列 'KamokuCode' の値は DBNull です。", e)
                 End Try

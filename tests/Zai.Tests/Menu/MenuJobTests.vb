@@ -94,6 +94,7 @@ Public Class MenuJobTests
         "mnuSpShiwakeDataImport: the screen first asks for the file in frmZaiSpImportDataShitei (modal); this test closes every dialog (not OK), and the screen closes itself as its code says (frmZaiSpShiwakeDataImport.2.vb:264-270); M4SpShiwakeDataImport tests run the job's work",
         "mnuSpShiwakeJishoZeiritsuChikanSelect: not offered: the menu disables its button after every rule (frmZaiFwMenu.4.vb:376-382)",
         "mnuSpShiwakeList: the screen first asks for the month in frmZaiSpTsukiShitei (modal); this test closes every dialog (not OK), and the screen closes itself as its code says",
+        "mnuSwJidoTanaoroshiKeisan: the screen first asks for the months in frmZaiSwJidoTanaoroshiTsukiShitei (modal); this test closes every dialog (not OK), and the screen closes itself as its code says (frmZaiSwJidoTanaoroshiKeisan.2.vb:556-563); M2SwJournalScreensTests runs the job's work",
         "mnuSwShiwakeOverlapCheck: its screen first shows the conditions dialog frmZaiSwShiwakeOverlapCheckShiji modally; this test closes every dialog (not OK), and the screen then closes itself as its code says (frmZaiSwShiwakeOverlapCheck.vb:59-66); M2SwShiwakeOverlapCheckTests runs the job's work"
     }
 

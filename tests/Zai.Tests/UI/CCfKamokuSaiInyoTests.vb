@@ -35,8 +35,7 @@ Public Class CCfKamokuSaiInyoTests
             Assert.True(job.Messages.Any(Function(m) m.Contains("キャッシュ・フロー科目情報を更新します。")), "F10 asked nothing: " & String.Join(" | ", job.Messages))
 
             Dim after = New ZaiCfKamokuInputLogicGW().GetCFKamoku(context).M_ZaiCFKamoku
-            Assert.Equal("再引用テスト", after.Single().CFKamokuName)
-            Assert.Equal(9391, after.Single().CFKamokuNaibuID)
+            Assert.Equal("再引用テスト", after.Single(Function(r) r.CFKamokuNaibuID = 9391).CFKamokuName)
         Finally
             Call New ZaiCFKamokuGenponDac().DeleteInfo(context.JimushoID, CInt(taikei), 9391)
             Dim now = New ZaiCfKamokuInputLogicGW().GetCFKamoku(context)

@@ -5,7 +5,7 @@ Imports Jalnorex.Ixvorio.Framework.DataAccess
 ''' The cash-flow statements (048 frmZaiCfKeisanshoOutput, mnuCfKeisanshoOutput, and the three-period one,
 ''' frmZaiCf3kiHikakuCFKeisanshoOutput, mnuCf3kiHikakuCFKeisanshoOutput): F9 works out each cash-flow item
 ''' from the accounts linked to it and prints it with Excel chosen (their only edits, 050 ..._exl): the
-''' seeded detail item "2", linked to an account's current balance of 12,345, is written on its line with
+''' seeded detail item 営業収入 (2), linked to an account's current balance of 12,345, is written on its line with
 ''' that amount as the current period's. Each test writes the account's cash-flow copy, its financial
 ''' balance and the link (account key 9397) and removes them, and the balances F9 stores, at the end.
 ''' </summary>
@@ -28,7 +28,7 @@ Public Class CCfKeisanshoOutputTests
         Dim context = Program.CreateMenu().UserContext
         Execute("INSERT INTO M_ZaiCFKanjoKamoku (JimushoID, NaibuID, KamokuNaibuID, KamokuCode, KamokuCodeChar, HyojiName, ShiyoKbn, HojoShiyoKbn) VALUES (@JimushoID, @NaibuID, 9397, 9397, N'9397', N'CF現金', N'1', 0)", context)
         Execute("INSERT INTO M_ZaiCFZaimuZandaka (JimushoID, NaibuID, KiKbn, Renban, ShikibetsuKamokuKbn, ShikibetsuKamokuNaibuID, TogetsuZandaka, ZengetsuZandaka, KariHasseiGaku, KashiHasseiGaku) VALUES (@JimushoID, @NaibuID, N'1', 1, N'1', 9397, 12345, 0, 12345, 0)", context)
-        Execute("INSERT INTO M_ZaiCFKamokuInyoSettei (JimushoID, NaibuID, ShikibetsuKamokuKbn, ShikibetsuKamokuNaibuID, InyoKbn, KagenKbn, CFKamokuNaibuID, Renban) VALUES (@JimushoID, @NaibuID, N'1', 9397, N'4', N'0', 2, 1)", context)
+        Execute("INSERT INTO M_ZaiCFKamokuInyoSettei (JimushoID, NaibuID, ShikibetsuKamokuKbn, ShikibetsuKamokuNaibuID, InyoKbn, KagenKbn, CFKamokuNaibuID, Renban) VALUES (@JimushoID, @NaibuID, N'1', 9397, N'4', N'0', 2, 9)", context)
         Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
         Directory.CreateDirectory(dir)
         Dim before = Directory.GetFiles(dir)
@@ -55,7 +55,7 @@ Public Class CCfKeisanshoOutputTests
     Public Sub StatementWritesTheItemWithItsLinkedBalance()
         Using xls As New ExcelCreator.XlsCreator()
             xls.ReadBook(PrintWithLinkedBalance("mnuCfKeisanshoOutput", "ZaiCfKeisanshoOutputEdit"))
-            Dim line As Integer = Enumerable.Range(6, 20).FirstOrDefault(Function(r) Convert.ToString(xls.Cell("E" & r).Value) = "2")
+            Dim line As Integer = Enumerable.Range(6, 20).FirstOrDefault(Function(r) Convert.ToString(xls.Cell("E" & r).Value) = "営業収入")
             Assert.True(line > 0, "the item is on no line")
             Assert.Equal(12345D, Convert.ToDecimal(xls.Cell("H" & line).Value))
         End Using
@@ -66,7 +66,7 @@ Public Class CCfKeisanshoOutputTests
     Public Sub ThreePeriodStatementWritesTheItemsCurrentPeriodAmount()
         Using xls As New ExcelCreator.XlsCreator()
             xls.ReadBook(PrintWithLinkedBalance("mnuCf3kiHikakuCFKeisanshoOutput", "ZaiCf3kiHikakuCFKeisanshoOutputEdit"))
-            Dim line As Integer = Enumerable.Range(7, 20).FirstOrDefault(Function(r) Convert.ToString(xls.Cell("B" & r).Value) = "2" OrElse Convert.ToString(xls.Cell("C" & r).Value) = "2")
+            Dim line As Integer = Enumerable.Range(7, 20).FirstOrDefault(Function(r) Convert.ToString(xls.Cell("B" & r).Value) = "営業収入" OrElse Convert.ToString(xls.Cell("C" & r).Value) = "営業収入")
             Assert.True(line > 0, "the item is on no line")
             Assert.Equal(12345D, Convert.ToDecimal(xls.Cell("L" & line).Value))
         End Using
