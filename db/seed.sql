@@ -1374,12 +1374,14 @@ INSERT INTO M_ZaiShohinUriageKamoku (JimushoID, NaibuID, ShohinUriageKamokuNaibu
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeShiiredaka', N'51', N'0', N'zai01', N'2026-04-01');
 
 -- the same lines for report 1, the statements of the month-by-month and two-period outputs (046 ZaiGtRengetsuTaishaku /
--- RengetsuSonneki / NikiHikakuShisanhyo OutputCreateLogic read report 1); and both reports' lines in the tables the
+-- RengetsuSonneki / NikiHikakuShisanhyo OutputCreateLogic read report 1), but the balance-sheet tables only: its
+-- profit-and-loss table 3 holds the breakdown lines above (a second line of an account would merge into one of twice
+-- its amount); and both reports' lines in the tables the
 -- view V_ZaiChohyoOrderEx stands for in the original database (a table here), which 024 ZaiFw2VChohyoOrderExDac reads
 -- for the month-by-month balance sheet: M_ZaiChohyoOrder (the line) and M_ZaiChohyoInyoKamoku (the account it quotes)
 INSERT INTO V_ZaiChohyoOrderEx (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, GyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, UchiwakeHyodai, OutputKbn, KamokuShiyoKbn, KamokuCode, KamokuCodeChar, KamokuName, KamokuHyojiName, KamokuYosoKbn, KamokuKariKashiKbn, KamokuBSPLKbn, GokeiShiyoKbn, GokeiCode, GokeiCodeChar, GokeiName, GokeiHyojiName, GokeiYosoKbn, GokeiKariKashiKbn, GokeiBSPLKbn)
 SELECT JimushoID, NaibuID, 1, HyoKbn, GyoRenban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, GyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, UchiwakeHyodai, OutputKbn, KamokuShiyoKbn, KamokuCode, KamokuCodeChar, KamokuName, KamokuHyojiName, KamokuYosoKbn, KamokuKariKashiKbn, KamokuBSPLKbn, GokeiShiyoKbn, GokeiCode, GokeiCodeChar, GokeiName, GokeiHyojiName, GokeiYosoKbn, GokeiKariKashiKbn, GokeiBSPLKbn
-  FROM V_ZaiChohyoOrderEx WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 5;
+  FROM V_ZaiChohyoOrderEx WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 5 AND HyoKbn <> 3;
 INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, 1, N'zai01', N'2026-04-01'
   FROM V_ZaiChohyoOrderEx WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber IN (1, 5);
