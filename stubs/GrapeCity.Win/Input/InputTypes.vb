@@ -632,7 +632,7 @@ Namespace GrapeCity.Win.Input
             Return m_Items.Contains(item)
         End Function
         Private Shared Function AsItem(ByVal item As Object) As Object
-            Return If(TypeOf item Is String, New ListItem() With {.Text = CStr(item)}, item)
+            Return If(TypeOf item Is String, New ListItem() With {.Text = CStr(item), .Content = CStr(item)}, item)
         End Function
         Public Shared Narrowing Operator CType(ByVal items As ComboBox.ObjectCollection) As ListItemCollectionBase
             Return If(items Is Nothing, Nothing, New ListItemCollectionBase(items))
