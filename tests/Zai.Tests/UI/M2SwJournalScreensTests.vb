@@ -19,7 +19,8 @@ Public Class M2SwJournalScreensTests
 
     ''' <summary>
     ''' 入力形態 > 出納帳: cash book 111 with May chosen, a receipt of 8,888 from 売上高 typed and confirmed is written when
-    ''' the book closes, and the journal button opens the book again (the style is remembered) showing it with its balance.
+    ''' the book closes, and the journal button opens the book again (the style is remembered) showing it with its balance:
+    ''' 8,888 and its 10% tax of 889, which the client keeps in the voucher (ZeinukiOmitZeiShiwakeKbn).
     ''' </summary>
     <Fact>
     Public Sub TheCashBookSavesAVoucherAndShowsItAgain()
@@ -46,7 +47,7 @@ Public Class M2SwJournalScreensTests
             End Sub))
             Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
             Assert.Equal({New Date(2026, 5, 12), 1, 5}, Voucher("SELECT DenpyoDate, KariKamokuNaibuID, KashiKamokuNaibuID FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND Kingaku = 8888"))
-            Assert.Equal(8888D, CDec(balance))
+            Assert.Equal(9777D, CDec(balance))
         Finally
             Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND Kingaku = 8888")
         End Try
