@@ -47,6 +47,8 @@ Public MustInherit Class ZaiCfPlainOutputEdit
             left += c.Width
         Next
         Me.PrintWidth = Math.Max(7.0!, left)
+        ' A list wider than an A4 page stands across it.
+        If left > 7.0! Then Me.PageSettings.Orientation = GrapeCity.ActiveReports.Document.Section.PageOrientation.Landscape
         Me.Sections.Add(PageHeader)
         Me.Sections.Add(Detail)
     End Sub
