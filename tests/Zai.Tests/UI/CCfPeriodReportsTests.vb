@@ -4,7 +4,7 @@ Imports Jalnorex.Ixvorio.Zai.Fw.Data
 Imports Jalnorex.Ixvorio.Zai.Fw.DataAccess
 
 ''' <summary>
-''' The cash-flow lists a user prints after the calculation period (048, each by its menu button and F9 with PDF
+''' The cash-flow lists a user prints after the calculation period (048: 08-52, 08-53, 08-56, each by its menu button and F9 with PDF
 ''' chosen): the April voucher 普通預金 / 売上高 110,000 is taken in by 08-31's F10 (the first half year), and the
 ''' list prints it on its line. The test writes the voucher (serial 99852), and removes it, what F10 and F9 wrote
 ''' and the period at the end.
@@ -73,6 +73,14 @@ Public Class CCfPeriodReportsTests
     Public Sub QuoteCheckListPrintsTheAccountWithItsItem()
         Dim line As String = LineOf(PrintAfterPeriod("mnuCfZaimuKamokuInyoKakuninHyoOutput", "ZaiCfZaimuKamokuInyoKakuninHyoOutputEdit"), "売上高")
         Assert.Contains("CFChoseiName: 営業収入", line)
+    End Sub
+
+    ''' <summary>08-53 現金同等物調整内容一覧表: the cash-equivalents row with its title and the voucher's cash at the period's end.</summary>
+    <Fact>
+    Public Sub CashEquivalentsListPrintsTheRowWithItsCash()
+        Dim report As String = PrintAfterPeriod("mnuCfGenkinDotobutsuNaiyoOutput", "ZaiCfGenkinDotobutsuNaiyoOutputEdit")
+        Assert.Contains("DataTitle1: 現金及び現金同等物", report)
+        Assert.Contains("KimatsuZandaka1: 110,000", report)
     End Sub
 
 End Class
