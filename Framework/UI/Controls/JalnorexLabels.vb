@@ -31,6 +31,10 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Public Sub New()
             MyBase.New()
             Me.AutoSize = False
+            ' Mono's Label draws whole lines only (LineLimit): of a text wrapped to more lines than the label's height
+            ' holds in full, the cut last line is dropped, where Windows draws it cut. The label draws it as Windows does.
+            Dim format As StringFormat = TryCast(GetType(System.Windows.Forms.Label).GetField("string_format", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(Me), StringFormat)
+            If format IsNot Nothing Then format.FormatFlags = format.FormatFlags And Not StringFormatFlags.LineLimit
         End Sub
 
         <Category("Jalnorex")>
