@@ -6,8 +6,9 @@ Imports Jalnorex.Ixvorio.Framework.UI
 ''' The department balance job of 060 (mnuBmZandakaInput, frmZaiBmZandakaInput): after a department code and the
 ''' month (経過月 April) are entered, an April debit amount typed on the department account's row (売上高, made a
 ''' department account for the test) is stored for that department, account and the current period
-''' (M_ZaiBumonKamokuZandaka.KarikataHasseiGaku1) when the screen closes. Department, balance rows and the account's
-''' setting are the test's own and put back at the end.
+''' (M_ZaiBumonKamokuZandaka.KarikataHasseiGaku1) when 確認 is pressed (which then clears the screen for the next
+''' department, as its code says, rather than closing it). Department, balance rows and the account's setting are the
+''' test's own and put back at the end.
 ''' </summary>
 <Collection("Database")>
 Public Class BBmZandakaInputJobTests
@@ -15,7 +16,7 @@ Public Class BBmZandakaInputJobTests
     Private Const BumonNaibuID As Integer = 99491
 
     <Fact>
-    Public Sub CloseStoresTheTypedMonthAmountOfTheDepartment()
+    Public Sub ConfirmStoresTheTypedMonthAmountOfTheDepartment()
         Dim listed As String = Nothing
         Dim stored As New List(Of String)()
         Dim job As New BMenuJob(Function(f) False)
@@ -42,7 +43,7 @@ Public Class BBmZandakaInputJobTests
                                                      listed = sheet(0, 0).Text
                                                      sheet(2, 0).Value = 70000D
                                                  End If
-                                                 screen.Close()
+                                                 DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
                                                  Application.DoEvents()
                                              End Sub)
                 Using cmd As New SqlCommand("SELECT K.KamokuCode, Z.KiKbn, Z.KarikataHasseiGaku1 FROM M_ZaiBumonKamokuZandaka AS Z INNER JOIN M_ZaiKanjoKamoku AS K ON K.JimushoID = Z.JimushoID AND K.NaibuID = Z.NaibuID AND K.KamokuNaibuID = Z.KamokuNaibuID WHERE Z.JimushoID = '0001' AND Z.NaibuID = 1 AND Z.BumonNaibuID = @p0", con)
