@@ -294,6 +294,11 @@ INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, 
 -- 063 ZaiGtHokokushikiShisanhyoOutputEdit sizes its lines by that value); the budget control table on plain paper ('0' 白紙,
 -- 058 frmZaiFw2YosanKanriYoshikiSettei), since 073 frmZaiKaYosanKanriOutput lists its report by that value alone
 INSERT INTO M_ZaiOutputStyle (JimushoID, NaibuID, ShKeisanUchiZeigaiPLKamokuOutputKbn, ShisanhyoPaperKbn, ShisanhyoGyokanKbn, YosanKanriHyoPaperKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 0, N'1', N'0', N'0', N'zai01', N'2026-04-01');
+-- the comparison statements' styles at their style screens' first choices (058 frmZaiFw2GokiTaihi*YoshikiSettei,
+-- frmZaiFw2SankiHikakuSonnekiYoshikiSettei, frmZaiFw2BumonSankiHikakuSonnekiSettei): closing entries included, yen, occurrence
+-- amounts, earlier periods at their year-end ('0', 032/087 read month 13), trend base the period before, ratio on net sales;
+-- NULL left them no month, so 032 read a column 'HasseiGaku0' / 'Zandaka0' and the style screens refused to show
+UPDATE M_ZaiOutputStyle SET GokiBSZennnenOutput = N'0', GokiBSSuseiKijunNen = N'0', GokiBSKessanShiwakeKbn = 1, GokiBSTanniKbn = N'0', GokiPLZennnenOutput = N'0', GokiPLSuseiKijunNen = N'0', GokiPLKessanShiwakeKbn = 1, GokiPLTanniKbn = N'0', SankiPLZennnenOutput = N'0', SankiPLHasseiKbn = N'0', SankiPLSeizoGenkaKoseihiBunbo = N'0', SankiPLKessanShiwakeKbn = 1, SankiPLTanniKbn = N'0', BumonSankiHikakuSonnekiZenkiOutput = N'0', BumonSankiHikakuSonnekiSeizoGenkaKoseihiBunbo = N'0' WHERE JimushoID = N'0001' AND NaibuID = 1;
 
 -- billing (invoice) kinds of the office, read by ZaiFwSeikyuKbnLogic: ControlKbn 0 plain, 2 transitional measure
 -- (the logic takes the transitional period from the ControlKbn 2/3 rows, so one is needed); no use outside the period

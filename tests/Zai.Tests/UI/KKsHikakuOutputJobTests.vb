@@ -12,8 +12,8 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' (month 12) of the seeded year, prints the figures 032 builds from the report order rows, the balances
 ''' of each period and the seeded total accounts, whose balances are the ratios' denominators (資産 for the
 ''' balance sheet, 純売上 for the income statements; before they were seeded, 032 stopped with a
-''' NullReferenceException). The test writes what the seed leaves to the user: the screen's output style
-''' (F6: earlier periods at their year-end; with none chosen 032 reads a column 'Zandaka0'), report order
+''' NullReferenceException). The test writes what it relies on: the screen's output style (F6: earlier
+''' periods at their year-end, as seeded), and what the seed leaves to the user: report order
 ''' rows for 普通預金 / 仕入高 (accounts the other tests' vouchers leave alone), 普通預金 totalling into 資産,
 ''' opening balances of 普通預金 for the five years and one purchase paid from it in June of the year
 ''' before (the current year's figures are left to the ratios: other tests' vouchers of the current year
