@@ -84,31 +84,51 @@ Public Class CHjSubAccountTests
         End Try
     End Sub
 
+    ''' <summary>Presses the job's button, lets the screen take its inputs, chooses PDF and presses F9; the printed report's text.</summary>
+    Private Shared Function PrintPdf(menuID As String, reportClass As String, inputs As Action(Of Form)) As String
+        Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "ReportPrint")
+        IO.Directory.CreateDirectory(dir)
+        Dim before = IO.Directory.GetFiles(dir)
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run(menuID, Sub(frm)
+                            inputs(frm)
+                            DirectCast(frm.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                            BMenuJob.Press(frm, 9)
+                        End Sub)
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors) & String.Join(" | ", job.Messages))
+        Dim printed = IO.Directory.GetFiles(dir, reportClass & "-*").Except(before).ToArray()
+        Assert.True(printed.Length = 1, "no report was printed: " & String.Join(" | ", job.Messages))
+        Return IO.File.ReadAllText(printed(0))
+    End Function
+
     ''' <summary>
-    ''' mnuHjRengetsuOutput (type 発生, every sub-account of the account, in yen): the sub-account's line
-    ''' carries the voucher as the second month's debit. Its two report edits stand in no part, so the
-    ''' test reads the data.
+    ''' mnuHjRengetsuOutput (type 発生, every sub-account): the account typed, PDF, F9; the sub-account's line of the
+    ''' report carries the voucher in the period's second month.
     ''' </summary>
     <Fact>
-    Public Sub RengetsuCarriesTheSubAccountsMonthAmount()
+    Public Sub RengetsuPrintsTheSubAccountsMonthAmount()
         WithSubAccountVoucher(Sub(context)
-                                  Dim input As New ZaiHjRengetsuInputData()
-                                  input.OutTsuki = 12
-                                  input.KessanShiwake = 0
-                                  input.OutType = 1
-                                  input.OutTanni = 0
-                                  input.OutKamokuCode = Urikake
-                                  input.OutKamokuName = ""
-                                  input.OutZeroKamoku = 0
-                                  input.OutHojoKbn = 1
-                                  input.OutHojoCodeFrom = ""
-                                  input.OutHojoCodeTo = ""
-                                  input.ShiteiKamokuCodeDs = New CZaiShiteiKamokuCodeData()
-                                  Dim result = New Jalnorex.Ixvorio.Zai.Hj.UI.ServiceGateway.ZaiHjRengetsuOutputCreateLogicGW().CreateReportData(context, input)
-                                  Assert.True(result.OutputDataFlg)
-                                  Dim line As DataRow = result.NenkanShukeiMeisaiDs.C_ZaiRengetsuOutputMeisai.Rows.Cast(Of DataRow)().Single(Function(r) CStr(r("HojoCode")) = "1")
-                                  Assert.Equal("補助得意先", CStr(line("HojoHyojiName")))
-                                  Assert.Equal(54321D, CDec(line("KarikataHasseiGaku2")))
+                                  Dim text As String = PrintPdf("mnuHjRengetsuOutput", "ZaiHjRengetsuHasseiZanOutputEdit",
+                                                                Sub(frm)
+                                                                    frm.Controls.Find("uclOutputKamokuCode", True).Single().Text = CStr(Urikake)
+                                                                    DirectCast(frm.Controls.Find("uclOutputMonth", True).Single(), Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor).Value = 3
+                                                                End Sub)
+                                  Assert.Contains("補助得意先", text)
+                                  Assert.Contains("54,321", text)
+                              End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' mnuHjShukeiOutput (all accounts, up to March): PDF, F9; the report carries the sub-account's line with the
+    ''' voucher's 54,321.
+    ''' </summary>
+    <Fact>
+    Public Sub ShukeiPrintsTheSubAccountsAmount()
+        WithSubAccountVoucher(Sub(context)
+                                  Dim text As String = PrintPdf("mnuHjShukeiOutput", "ZaiHjShukeiOutputEdit",
+                                                                Sub(frm) DirectCast(frm.Controls.Find("uclOutputMonth", True).Single(), Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor).Value = 3)
+                                  Assert.Contains("補助得意先", text)
+                                  Assert.Contains("54,321", text)
                               End Sub)
     End Sub
 
