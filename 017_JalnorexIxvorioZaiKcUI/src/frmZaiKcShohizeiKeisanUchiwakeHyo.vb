@@ -217,7 +217,7 @@ Partial Public Class frmZaiKcShohizeiKeisanUchiwakeHyo
         Me._f3KeyText = Me.uclBaseFunction.F3KeyText
 
         '内訳表ユーザーコントロールの生成
-        Me.ucKazeiHyojunGaku = New frmZaiKcShohizeiKeisanUriage(ShohizeiUchiwakeID.KazeiHyojun)
+        Me.ucKazeiHyojunGaku = New frmZaiKcShohizeiKeisanUriage(ShohizeiUchiwakeID.ZaiKcShohizeiKeisanUriageUchiwakehyou)
         ' Each table is built once, docked to fill the panel and hidden. Switching types only
         ' toggles visibility and reloads data through ShowData. Each child index given to
         ' SetChildIndex equals the combo Value code of that table.
@@ -226,31 +226,31 @@ Partial Public Class frmZaiKcShohizeiKeisanUchiwakeHyo
         Me.pnlUchiwakehyo.Controls.Add(Me.ucKazeiHyojunGaku)
         Me.pnlUchiwakehyo.Controls.SetChildIndex(Me.ucKazeiHyojunGaku, 0)
 
-        Me.ucKashidaoshiKaishu = New frmZaiKcShohizeiKeisanUriage(ShohizeiUchiwakeID.KashiDaoreKaishu)
+        Me.ucKashidaoshiKaishu = New frmZaiKcShohizeiKeisanUriage(ShohizeiUchiwakeID.ZaiKcShohizeiKeisanUriageUchiwakehyou1)
         Me.ucKashidaoshiKaishu.Dock = DockStyle.Fill
         Me.ucKashidaoshiKaishu.Visible = False
         Me.pnlUchiwakehyo.Controls.Add(Me.ucKashidaoshiKaishu)
         Me.pnlUchiwakehyo.Controls.SetChildIndex(Me.ucKashidaoshiKaishu, 1)
 
-        Me.ucKazeiShiire = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.KazeiShiire)
+        Me.ucKazeiShiire = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.ZaiKcShohizeiTsukeUriage)
         Me.ucKazeiShiire.Dock = DockStyle.Fill
         Me.ucKazeiShiire.Visible = False
         Me.pnlUchiwakehyo.Controls.Add(Me.ucKazeiShiire)
         Me.pnlUchiwakehyo.Controls.SetChildIndex(Me.ucKazeiShiire, 2)
 
-        Me.uclKazeiKamotsu = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.KazeiKamotsu)
+        Me.uclKazeiKamotsu = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.ZaiKcShohizeiTsukeSonotaUriage)
         Me.uclKazeiKamotsu.Dock = DockStyle.Fill
         Me.uclKazeiKamotsu.Visible = False
         Me.pnlUchiwakehyo.Controls.Add(Me.uclKazeiKamotsu)
         Me.pnlUchiwakehyo.Controls.SetChildIndex(Me.uclKazeiKamotsu, 3)
 
-        Me.ucHenkantouTaika = New frmZaiKcShohizeiKeisanUriage(ShohizeiUchiwakeID.HenkantoTaika)
+        Me.ucHenkantouTaika = New frmZaiKcShohizeiKeisanUriage(ShohizeiUchiwakeID.ZaiKcShohizeiKeisanDetail)
         Me.ucHenkantouTaika.Dock = DockStyle.Fill
         Me.ucHenkantouTaika.Visible = False
         Me.pnlUchiwakehyo.Controls.Add(Me.ucHenkantouTaika)
         Me.pnlUchiwakehyo.Controls.SetChildIndex(Me.ucHenkantouTaika, 4)
 
-        Me.ucKashidaore = New frmZaiKcShohizeiKeisanUriage(ShohizeiUchiwakeID.KashiDaoreZeigaku)
+        Me.ucKashidaore = New frmZaiKcShohizeiKeisanUriage(ShohizeiUchiwakeID.ZaiKcShohizeiKeisanDetailUriage)
         Me.ucKashidaore.Dock = DockStyle.Fill
         Me.ucKashidaore.Visible = False
         Me.pnlUchiwakehyo.Controls.Add(Me.ucKashidaore)
@@ -262,61 +262,61 @@ Partial Public Class frmZaiKcShohizeiKeisanUchiwakeHyo
         Me.pnlUchiwakehyo.Controls.Add(Me.ucKazeiShiireOyobiKazeiKamotsu)
         Me.pnlUchiwakehyo.Controls.SetChildIndex(Me.ucKazeiShiireOyobiKazeiKamotsu, 16)
 
-        Me.ucKazeiShiireHenkan = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.KazeiShiireHenkan)
+        Me.ucKazeiShiireHenkan = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.ZaiKcShohizeiTsukeYushutsuMenjo)
         Me.ucKazeiShiireHenkan.Dock = DockStyle.Fill
         Me.ucKazeiShiireHenkan.Visible = False
         Me.pnlUchiwakehyo.Controls.Add(Me.ucKazeiShiireHenkan)
         Me.pnlUchiwakehyo.Controls.SetChildIndex(Me.ucKazeiShiireHenkan, 6)
 
-        Me.ucKazeiShiire80 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.KazeiShiire80PerKojo)
+        Me.ucKazeiShiire80 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.ZaiKcShohizeiKomiUriage)
         Me.ucKazeiShiire80.Dock = DockStyle.Fill
         Me.ucKazeiShiire80.Visible = False
         Me.pnlUchiwakehyo.Controls.Add(Me.ucKazeiShiire80)
         Me.pnlUchiwakehyo.Controls.SetChildIndex(Me.ucKazeiShiire80, 8)
 
-        Me.ucKazeiShiireHenkan80 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.KazeiShiireHenkan80PerKojo)
+        Me.ucKazeiShiireHenkan80 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.ZaiKcShohizeiKomiYushutsuMenjo)
         Me.ucKazeiShiireHenkan80.Dock = DockStyle.Fill
         Me.ucKazeiShiireHenkan80.Visible = False
         Me.pnlUchiwakehyo.Controls.Add(Me.ucKazeiShiireHenkan80)
         Me.pnlUchiwakehyo.Controls.SetChildIndex(Me.ucKazeiShiireHenkan80, 9)
 
-        Me.ucKazeiShiire70 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.KazeiShiire70PerKojo)
+        Me.ucKazeiShiire70 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.ZaiKcShohizeiKomiD)
         Me.ucKazeiShiire70.Dock = DockStyle.Fill
         Me.ucKazeiShiire70.Visible = False
         Me.pnlUchiwakehyo.Controls.Add(Me.ucKazeiShiire70)
         Me.pnlUchiwakehyo.Controls.SetChildIndex(Me.ucKazeiShiire70, 12)
 
-        Me.ucKazeiShiireHenkan70 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.KazeiShiireHenkan70PerKojo)
+        Me.ucKazeiShiireHenkan70 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.ZaiKcShohizeiKomiYushutsuMenjoD)
         Me.ucKazeiShiireHenkan70.Dock = DockStyle.Fill
         Me.ucKazeiShiireHenkan70.Visible = False
         Me.pnlUchiwakehyo.Controls.Add(Me.ucKazeiShiireHenkan70)
         Me.pnlUchiwakehyo.Controls.SetChildIndex(Me.ucKazeiShiireHenkan70, 13)
 
-        Me.ucKazeiShiire50 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.KazeiShiire50PerKojo)
+        Me.ucKazeiShiire50 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.ZaiKcShohizeiKomiC)
         Me.ucKazeiShiire50.Dock = DockStyle.Fill
         Me.ucKazeiShiire50.Visible = False
         Me.pnlUchiwakehyo.Controls.Add(Me.ucKazeiShiire50)
         Me.pnlUchiwakehyo.Controls.SetChildIndex(Me.ucKazeiShiire50, 10)
 
-        Me.ucKazeiShiireHenkan50 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.KazeiShiireHenkan50PerKojo)
+        Me.ucKazeiShiireHenkan50 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.ZaiKcShohizeiKomiYushutsuMenjoC)
         Me.ucKazeiShiireHenkan50.Dock = DockStyle.Fill
         Me.ucKazeiShiireHenkan50.Visible = False
         Me.pnlUchiwakehyo.Controls.Add(Me.ucKazeiShiireHenkan50)
         Me.pnlUchiwakehyo.Controls.SetChildIndex(Me.ucKazeiShiireHenkan50, 11)
 
-        Me.ucKazeiShiire30 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.KazeiShiire30PerKojo)
+        Me.ucKazeiShiire30 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.ZaiKcShohizeiKomiB)
         Me.ucKazeiShiire30.Dock = DockStyle.Fill
         Me.ucKazeiShiire30.Visible = False
         Me.pnlUchiwakehyo.Controls.Add(Me.ucKazeiShiire30)
         Me.pnlUchiwakehyo.Controls.SetChildIndex(Me.ucKazeiShiire30, 14)
 
-        Me.ucKazeiShiireHenkan30 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.KazeiShiireHenkan30PerKojo)
+        Me.ucKazeiShiireHenkan30 = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.ZaiKcShohizeiKomiYushutsuMenjoB)
         Me.ucKazeiShiireHenkan30.Dock = DockStyle.Fill
         Me.ucKazeiShiireHenkan30.Visible = False
         Me.pnlUchiwakehyo.Controls.Add(Me.ucKazeiShiireHenkan30)
         Me.pnlUchiwakehyo.Controls.SetChildIndex(Me.ucKazeiShiireHenkan30, 15)
 
-        Me.ucTanaoroshi = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.Tanaoroshi)
+        Me.ucTanaoroshi = New frmZaiKcShohizeiKeisanShiire(ShohizeiUchiwakeID.ZaiKcShohizeiTsukeKadoKenUriage)
         Me.ucTanaoroshi.Dock = DockStyle.Fill
         Me.ucTanaoroshi.Visible = False
         Me.pnlUchiwakehyo.Controls.Add(Me.ucTanaoroshi)
