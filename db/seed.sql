@@ -292,8 +292,16 @@ INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, 
 -- output style of the client (the output screens read row 0; every setting at its default, NULL read as 0/''; the trial
 -- balance's line spacing '0' 自動 as its style screen writes it, 058 frmZaiFw2ShisanhyoYoshikiSettei.4.vb:458-461, since
 -- 063 ZaiGtHokokushikiShisanhyoOutputEdit sizes its lines by that value); the budget control table on plain paper ('0' 白紙,
--- 058 frmZaiFw2YosanKanriYoshikiSettei), since 073 frmZaiKaYosanKanriOutput lists its report by that value alone
-INSERT INTO M_ZaiOutputStyle (JimushoID, NaibuID, ShKeisanUchiZeigaiPLKamokuOutputKbn, ShisanhyoPaperKbn, ShisanhyoGyokanKbn, YosanKanriHyoPaperKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 0, N'1', N'0', N'0', N'zai01', N'2026-04-01');
+-- 058 frmZaiFw2YosanKanriYoshikiSettei), since 073 frmZaiKaYosanKanriOutput lists its report by that value alone; the
+-- closing statements' paper '0' 勘定式 (the first choice of 058 frmZaiFw2KessanYoshikiSettei), since 006 frmZaiKsOutput
+-- shows its report choices by that value and refuses any other
+INSERT INTO M_ZaiOutputStyle (JimushoID, NaibuID, ShKeisanUchiZeigaiPLKamokuOutputKbn, ShisanhyoPaperKbn, ShisanhyoGyokanKbn, YosanKanriHyoPaperKbn, KessanYoshiShuruiKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 0, N'1', N'0', N'0', N'0', N'zai01', N'2026-04-01');
+
+-- the client's closing statement (M_ZaiKessansho), as client creation makes it with nothing entered; 006 frmZaiKsInput
+-- writes its output settings into this row at Load;
+INSERT INTO M_ZaiKessansho (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'zai01', N'2026-04-01');
+-- and its 23 equity lines (M_ZaiKessanshoKabunushi, Renban 1-23, nothing entered; Load totals rows 2-21 into row 22)
+INSERT INTO M_ZaiKessanshoKabunushi (JimushoID, NaibuID, Renban, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 1, N'zai01', N'2026-04-01'), (N'0001', 1, 2, N'zai01', N'2026-04-01'), (N'0001', 1, 3, N'zai01', N'2026-04-01'), (N'0001', 1, 4, N'zai01', N'2026-04-01'), (N'0001', 1, 5, N'zai01', N'2026-04-01'), (N'0001', 1, 6, N'zai01', N'2026-04-01'), (N'0001', 1, 7, N'zai01', N'2026-04-01'), (N'0001', 1, 8, N'zai01', N'2026-04-01'), (N'0001', 1, 9, N'zai01', N'2026-04-01'), (N'0001', 1, 10, N'zai01', N'2026-04-01'), (N'0001', 1, 11, N'zai01', N'2026-04-01'), (N'0001', 1, 12, N'zai01', N'2026-04-01'), (N'0001', 1, 13, N'zai01', N'2026-04-01'), (N'0001', 1, 14, N'zai01', N'2026-04-01'), (N'0001', 1, 15, N'zai01', N'2026-04-01'), (N'0001', 1, 16, N'zai01', N'2026-04-01'), (N'0001', 1, 17, N'zai01', N'2026-04-01'), (N'0001', 1, 18, N'zai01', N'2026-04-01'), (N'0001', 1, 19, N'zai01', N'2026-04-01'), (N'0001', 1, 20, N'zai01', N'2026-04-01'), (N'0001', 1, 21, N'zai01', N'2026-04-01'), (N'0001', 1, 22, N'zai01', N'2026-04-01'), (N'0001', 1, 23, N'zai01', N'2026-04-01');
 
 -- billing (invoice) kinds of the office, read by ZaiFwSeikyuKbnLogic: ControlKbn 0 plain, 2 transitional measure
 -- (the logic takes the transitional period from the ControlKbn 2/3 rows, so one is needed); no use outside the period
