@@ -2160,6 +2160,14 @@ Namespace GrapeCity.Win.ElTabelle
                 ShowActiveSheet()
             End If
         End Sub
+        ' The book lays its sheets out itself, each filling it, whatever a sheet's designer Anchor (None keeps a
+        ' sheet centred, so a screen that resizes its book pushed the sheet out of view)
+        Protected Overrides Sub OnLayout(levent As LayoutEventArgs)
+            MyBase.OnLayout(levent)
+            For Each s As Sheet In Sheets
+                If s.Dock = DockStyle.None AndAlso s.Anchor = AnchorStyles.None Then s.Bounds = DisplayRectangle
+            Next
+        End Sub
         ''' <summary>Whether the book's sheets paint changes at once</summary>
         Public Property Redraw As Boolean
             Get
