@@ -5374,7 +5374,8 @@ GO
 -- (the columns of VZaiShiwakeDenpyoData that come from those masters). The output amounts OutputKari/KashiKingaku are each
 -- side's posted amount Kari/KashiHasseigaku (lead's reading, 04:36: 051 adds the side's tax on top only with direct
 -- posting, so the output amount is the one without it); IsMenzei is the client's tax-exempt state as 042 ZaiShohizeiSetting
--- reads it (KazeiKbn '0' and no tax calculation for the exempt, MenzeiShohizeiCalcKbn). The typed set's other columns (tax
+-- reads it (KazeiKbn '0' and no tax calculation for the exempt, MenzeiShohizeiCalcKbn). Each side's rate and its name come from
+-- M_ZaiZeiritsu for the voucher's date, as the voucher search (routines.sql) takes them. The typed set's other columns (tax
 -- and invoice names, output tax amounts, notes) are not in it: how the original view derived them is not in the code.
 CREATE VIEW V_ZaiShiwakeDenpyoOutput AS
 SELECT D.*,
@@ -5388,7 +5389,8 @@ SELECT D.*,
        SB.BumonCode AS KashiBumonCode, SB.BumonName AS KashiBumonName,
        RK.HojoShiyoKbn AS KariHojoShiyoKbn, SK.HojoShiyoKbn AS KashiHojoShiyoKbn,
        D.KariHasseigaku AS OutputKariKingaku, D.KashiHasseigaku AS OutputKashiKingaku,
-       CAST(CASE WHEN KI.KazeiKbn = '0' AND ISNULL(BI.MenzeiShohizeiCalcKbn, 0) = 0 THEN 1 ELSE 0 END AS bit) AS IsMenzei
+       CAST(CASE WHEN KI.KazeiKbn = '0' AND ISNULL(BI.MenzeiShohizeiCalcKbn, 0) = 0 THEN 1 ELSE 0 END AS bit) AS IsMenzei,
+       RZ.Zeiritsu AS KariZeiritsu, RZ.ZeiritsuName AS KariZeiritsuName, SZ.Zeiritsu AS KashiZeiritsu, SZ.ZeiritsuName AS KashiZeiritsuName
   FROM M_ZaiShiwakeDenpyo AS D
   LEFT JOIN M_CmmKomonsakiInfo AS KI ON KI.JimushoID = D.JimushoID AND KI.NaibuID = D.NaibuID
   LEFT JOIN M_ZaiBasicInfo AS BI ON BI.JimushoID = D.JimushoID AND BI.NaibuID = D.NaibuID
@@ -5400,6 +5402,8 @@ SELECT D.*,
   LEFT JOIN M_ZaiHojoKamoku AS SH ON SH.JimushoID = D.JimushoID AND SH.NaibuID = D.NaibuID AND SH.KamokuNaibuID = D.KashiKamokuNaibuID
                               AND SH.HojoNaibuID = D.KashiHojoNaibuID
   LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS SB ON SB.JimushoID = D.JimushoID AND SB.NaibuID = D.NaibuID AND SB.BumonNaibuID = D.KashiBumonNaibuID
+  LEFT JOIN M_ZaiZeiritsu AS RZ ON RZ.JimushoID = D.JimushoID AND RZ.ZeiritsuKbn = D.KariZeiritsuKbn AND CAST(D.DenpyoDate AS datetime) BETWEEN RZ.ZeiritsuTekiyoKikanFrom AND RZ.ZeiritsuTekiyoKikanTo
+  LEFT JOIN M_ZaiZeiritsu AS SZ ON SZ.JimushoID = D.JimushoID AND SZ.ZeiritsuKbn = D.KashiZeiritsuKbn AND CAST(D.DenpyoDate AS datetime) BETWEEN SZ.ZeiritsuTekiyoKikanFrom AND SZ.ZeiritsuTekiyoKikanTo
 GO
 
 GO

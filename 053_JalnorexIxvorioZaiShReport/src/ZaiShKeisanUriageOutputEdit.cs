@@ -96,6 +96,9 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
         /// <summary>見出し行（期間・顧問先・合計）</summary>
         private DataRow header;
 
+        /// <summary>内訳・期間の税率別合計行（計算は見出し行の合計列を 0 に戻すので、合計はこちらから）</summary>
+        private DataTable gokei;
+
         /// <summary>金額の項目</summary>
         private static readonly string[] kingakuFields = { "ZeinukiTorihikiKingaku", "ZeikomiTorihikiKingaku", "Yushutsu", "Hikazei", "HiKazeiYushutsu", "KazeiUriagedaka", "TotalKingaku" };
 
@@ -124,6 +127,8 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             {
                 header = customInfo.KeisanOutputHeaderDs[id][kikan].Tables[0].Rows[0];
             }
+
+            gokei = customInfo.KeisanOutputGokeiDs != null && customInfo.KeisanOutputGokeiDs[id] != null && kikan < customInfo.KeisanOutputGokeiDs[id].Count ? customInfo.KeisanOutputGokeiDs[id][kikan].Tables[0] : null;
 
             // 明細は作成順（連番順）
             this.DataSource = customInfo.KeisanOutputMeisaiDs[id][kikan].Tables[0];
@@ -179,10 +184,10 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
 
         private void ReportFooter_Format(object sender, EventArgs e)
         {
-            // 合計は見出し行の合計列
+            // 合計は税率別合計行の和（合計列の名前から Gokei を除いた列）
             foreach (string name in gokeiFields)
             {
-                ((TextBox)this.ReportFooter.Controls[name]).Value = (header != null && header.Table.Columns.Contains(name)) ? header[name] : null;
+                ((TextBox)this.ReportFooter.Controls[name]).Value = gokei != null ? gokei.Compute("Sum(" + name.Substring(0, name.Length - 5) + ")", "") : null;
             }
         }
 
@@ -190,6 +195,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
         {
             customInfo = null;
             header = null;
+            gokei = null;
         }
 
         #region " ActiveReportsデザイナで生成されたコード "

@@ -8,7 +8,7 @@ Imports Jalnorex.Ixvorio.Zai.Sh.Data
 ''' The consumption-tax calculation sheet for taxable purchases (053
 ''' ZaiShKeisanKazeiShiireOutputEditControl and the ZaiShKeisanShiireOutputEdit it runs per split
 ''' period) printed for the seeded client: a period with rows gives a page with its accounts and
-''' the header's totals, an empty period gives none.
+''' its per-rate totals, an empty period gives none.
 ''' </summary>
 <Collection("Database")>
 Public Class ShKeisanReportTests
@@ -23,16 +23,23 @@ Public Class ShKeisanReportTests
         Dim meisais(16) As List(Of CZaiKeisanOutputMeisaiData)
         headers(id) = New List(Of CZaiKeisanOutputHeaderData)()
         meisais(id) = New List(Of CZaiKeisanOutputMeisaiData)()
+        Dim gokeis(16) As List(Of CZaiKeisanOutputGokeiData)
+        gokeis(id) = New List(Of CZaiKeisanOutputGokeiData)()
         For kikan As Integer = 0 To 1
             Dim header As New CZaiKeisanOutputHeaderData()
             Dim h = header.C_ZaiKeisanOutputHeader.NewC_ZaiKeisanOutputHeaderRow()
             h("ChohyoName") = "課税仕入れ計算書"
             h("KomonsakiCode") = "1001"
-            h("ZeinukiTorihikiKingakuGokei") = 300000D
-            h("ZeinukiTorihikiShohizeiGokei") = 30000D
-            h("ZeinukiZeikomiKingakuGokei") = 330000D
             header.C_ZaiKeisanOutputHeader.AddC_ZaiKeisanOutputHeaderRow(h)
             headers(id).Add(header)
+            ' The totals are the period's per-rate total rows (the calculation leaves the header's totals 0).
+            Dim gokei As New CZaiKeisanOutputGokeiData()
+            Dim g As DataRow = gokei.C_ZaiKeisanOutputGokei.NewRow()
+            For Each v In {({"ZeiritsuKbn", "5"}), ({"ZeinukiTorihikiKingaku", 300000D}), ({"ZeinukiTorihikiShohizei", 30000D}), ({"ZeinukiZeikomiKingaku", 330000D})}
+                g(CStr(v(0))) = v(1)
+            Next
+            gokei.C_ZaiKeisanOutputGokei.Rows.Add(g)
+            gokeis(id).Add(gokei)
             Dim meisai As New CZaiKeisanOutputMeisaiData()
             If kikan = 1 Then
                 Dim m = meisai.C_ZaiKeisanOutputMeisai.NewC_ZaiKeisanOutputMeisaiRow()
@@ -47,6 +54,7 @@ Public Class ShKeisanReportTests
         Next
         result.KeisanOutputHeaderDs = headers
         result.KeisanOutputMeisaiDs = meisais
+        result.KeisanOutputGokeiDs = gokeis
 
         Dim info As New PrintShijiDataInfo()
         info.Add("ZaiShKeisanKazeiShiireOutputEditControl", Nothing, result)

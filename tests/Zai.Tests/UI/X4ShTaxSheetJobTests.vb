@@ -1,0 +1,50 @@
+Imports System.Data.SqlClient
+Imports System.Text.RegularExpressions
+Imports Jalnorex.Ixvorio.Framework.DataAccess
+Imports Jalnorex.Ixvorio.Zai.Fw.UI
+
+''' <summary>
+''' The consumption-tax sheets of page 03 after a sale with 10% tax kept apart (4/10, 普通預金 131 to 売上高 511, 110,000
+''' and its tax 11,000, as 02-31 saves it): 03-31 (科目内訳明細書) prints the rate on the sale's line, and 03-32 (計算内訳表)
+''' prints the sale in the totals of its 課税標準額 sheet; each for April typed, printed by F9.
+''' </summary>
+<Collection("Database")>
+Public Class X4ShTaxSheetJobTests
+
+    <Fact>
+    Public Sub ASaleShowsItsRateAndTotalsOnTheTaxSheets()
+        Dim kamoku As String() = Nothing, keisan As String() = Nothing
+        Dim errors As New List(Of String)()
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            J02GtOutputJobTests.Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, InputSortNumber, DenpyoNumber, DenpyoDate, " &
+                                          "KariKamokuNaibuID, KariHojoNaibuID, KariHasseigaku, KariSeikyuKbn, KashiKamokuNaibuID, KashiHojoNaibuID, KashiHasseigaku, KashiKariUkeShohizei, " &
+                                          "KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, IsZeigakuDenpyoOmit) " &
+                                          "VALUES ('0001', 1, 99318, 0, '0', 1, 318, @p0, 2, 0, 110000, '2', 5, 0, 110000, 11000, '1', '5', 10, '2', 110000, 1)", New Date(2026, 4, 10))
+            Try
+                For Each job In {"mnuShKamokuOutput", "mnuShKeisanOutput"}
+                    Dim run As New BMenuJob(Function(f) False)
+                    Dim texts As String() = Printed.Reports(If(job = "mnuShKamokuOutput", "ZaiShKamokuOutputEdit", "ZaiShKeisanKazeiHyojunOutputEditControl"),
+                        Sub() run.Run(job, Sub(screen)
+                                               For Each name As String In {"uclFromOutputMonth", "uclToOutputMonth"}
+                                                   J02SwJobTests.TypeInto(screen.Controls.Find(name, True).Single().Controls.Find("txtTsukiAppoint", True).Single(), "4")
+                                               Next
+                                               BMenuJob.Press(screen, 9)
+                                           End Sub))
+                    If job = "mnuShKamokuOutput" Then kamoku = texts Else keisan = texts
+                    errors.AddRange(run.Errors)
+                Next
+            Finally
+                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99318")
+            End Try
+        End Using
+        Assert.True(errors.Count = 0, String.Join(Environment.NewLine, errors))
+        ' 03-31: the sale's line (511) carries its rate.
+        Dim line As String = Regex.Match(kamoku.Single(), " Text KamokuCode\((\d+)\): 511").Groups(1).Value
+        Assert.Matches(New Regex(" ZeiritsuName\(" & line & "\): 10\.00%\r?$", RegexOptions.Multiline), kamoku.Single())
+        ' 03-32: the 課税標準額 sheet's totals hold the sale.
+        Assert.Matches(New Regex(" ZeinukiTorihikiKingakuGokei: 110,000\r?$", RegexOptions.Multiline), keisan.Single())
+        Assert.Matches(New Regex(" KazeiUriagedakaGokei: 110,000\r?$", RegexOptions.Multiline), keisan.Single())
+    End Sub
+
+End Class
