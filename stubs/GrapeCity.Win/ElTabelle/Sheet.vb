@@ -72,6 +72,9 @@ Namespace GrapeCity.Win.ElTabelle
         Protected Overridable Function ColumnCaption(ByVal column As Integer) As String
             Return Nothing
         End Function
+        Protected Overridable Function RowCaption(ByVal row As Integer) As String
+            Return Nothing
+        End Function
 
         <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
         Public ReadOnly Property Columns As LineCollection(Of Column)
@@ -315,6 +318,15 @@ Namespace GrapeCity.Win.ElTabelle
                     View.Rows(i).Visible = Not r.Hidden
                 End If
             Next
+            ' row-header captions the code gave (a month or row number) are shown in a header column
+            Dim rowCaptions As String() = Enumerable.Range(0, rws).Select(Function(i) RowCaption(i)).ToArray()
+            View.RowHeadersVisible = rowCaptions.Any(Function(t) Not String.IsNullOrEmpty(t))
+            If View.RowHeadersVisible Then
+                For i As Integer = 0 To rws - 1
+                    View.Rows(i).HeaderCell.Value = If(rowCaptions(i), "")
+                Next
+                View.RowHeadersWidth = rowCaptions.Max(Function(t) TextRenderer.MeasureText(If(t, ""), View.Font).Width) + 16
+            End If
             View.Invalidate()
         End Sub
 
@@ -345,13 +357,17 @@ Namespace GrapeCity.Win.ElTabelle
                 e.Value = If(c IsNot Nothing AndAlso c.Text <> "", c.Text, If(button.Caption, ""))
                 Return
             End If
-            If c Is Nothing Then Return
-            If TypeOf c.Editor Is Editors.CheckBoxEditor Then
-                e.Value = If(c.Value Is Nothing OrElse IsDBNull(c.Value), "", If(CBool(c.Value), "■", "□"))
-            Else
-                e.Value = c.Text
+            If TypeOf EditorAt(e.RowIndex, e.ColumnIndex) Is Editors.CheckBoxEditor Then
+                e.Value = If(IsChecked(c), "■", "□")
+                Return
             End If
+            If c Is Nothing Then Return
+            e.Value = c.Text
         End Sub
+
+        Private Shared Function IsChecked(ByVal c As Cell) As Boolean
+            Return c IsNot Nothing AndAlso c.Value IsNot Nothing AndAlso Not IsDBNull(c.Value) AndAlso CStr(c.Value) <> "" AndAlso CBool(c.Value)
+        End Function
 
         Private Sub View_CellValuePushed(sender As Object, e As DataGridViewCellValueEventArgs) Handles View.CellValuePushed
             Dim c As Cell = GetCell(e.RowIndex, e.ColumnIndex)
@@ -422,9 +438,11 @@ Namespace GrapeCity.Win.ElTabelle
 
         Private Sub View_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles View.CellClick
             If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then
-                Dim c As Cell = FindCell(e.RowIndex, e.ColumnIndex)
-                If c IsNot Nothing AndAlso TypeOf c.Editor Is Editors.CheckBoxEditor AndAlso IsEditable(e.RowIndex, e.ColumnIndex) Then
-                    c.Value = Not (c.Value IsNot Nothing AndAlso Not IsDBNull(c.Value) AndAlso CStr(c.Value) <> "" AndAlso CBool(c.Value))
+                Dim check As Editors.CheckBoxEditor = TryCast(EditorAt(e.RowIndex, e.ColumnIndex), Editors.CheckBoxEditor)
+                Dim c As Cell = If(check IsNot Nothing, GetCell(e.RowIndex, e.ColumnIndex), FindCell(e.RowIndex, e.ColumnIndex))
+                If check IsNot Nothing AndAlso IsEditable(e.RowIndex, e.ColumnIndex) Then
+                    ' the value the check box's editor gives (True/False unless it names others, 1/0 say)
+                    c.Value = If(IsChecked(c), check.FalseValue, check.TrueValue)
                     OnCellEdited(e.RowIndex, e.ColumnIndex)
                     OnCheckChanged(e.RowIndex, e.ColumnIndex)
                 End If
@@ -739,6 +757,9 @@ Namespace GrapeCity.Win.ElTabelle
             Dim c As Column = Columns.Find(column)
             If c IsNot Nothing AndAlso c.Caption IsNot Nothing Then Return c.Caption
             Return ColumnHeaders.Caption(column)
+        End Function
+        Protected Overrides Function RowCaption(ByVal row As Integer) As String
+            Return If(RowHeaders.Visible, RowHeaders.RowCaption(row), Nothing)
         End Function
 
         Public Property MaxRows As Integer
