@@ -1,14 +1,12 @@
 Imports System.Data.SqlClient
-Imports System.Threading
 Imports Jalnorex.Ixvorio.Framework.DataAccess
 Imports Jalnorex.Ixvorio.Framework.UI
-Imports Jalnorex.Ixvorio.Zai.Fw.UI
 
 ''' <summary>
 ''' The detailed-output settings job of 019 (mnuSpShosaiOutputSetteiInput, frmZaiSpShosaiOutputSetteiInput):
 ''' the manufacturing-cost statement title typed on the screen and the minus-sign option are stored in the
-''' client's output style (ShosaiSeizogenkaHyodai, ShosaiFugoKbn "0") when the screen is confirmed. The two
-''' stored values are put back at the end.
+''' client's output style (ShosaiSeizogenkaHyodai, ShosaiFugoKbn "0") when the screen, opened by its menu button, is
+''' confirmed. The two stored values are put back at the end.
 ''' </summary>
 <Collection("Database")>
 Public Class M4SpShosaiOutputSetteiJobTests
@@ -21,31 +19,14 @@ Public Class M4SpShosaiOutputSetteiJobTests
             con.Open()
             Dim before As Object() = Read(con)
             Try
-                UiThread.Run(Sub()
-                                 Dim onError As ThreadExceptionEventHandler = Sub(s, e) errors.Add(e.Exception.ToString())
-                                 AddHandler Application.ThreadException, onError
-                                 Dim menu As frmZaiFwMenu = Program.CreateMenu()
-                                 Dim opened As Form = Nothing
-                                 Try
-                                     menu.Show()
-                                     Application.DoEvents()
-                                     Dim openedBefore As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
-                                     FormController.Instance.Open("frmZaiSpShosaiOutputSetteiInput", menu, Nothing)
-                                     Application.DoEvents()
-                                     opened = Application.OpenForms.Cast(Of Form)().First(Function(f) Not openedBefore.Contains(f) AndAlso f.Name = "frmZaiSpShosaiOutputSetteiInput")
-                                     DirectCast(opened.Controls.Find("txtShosaiSeizogenkaHyodai", True).Single(), JalnorexTextEditor).DBValue = "M4製造原価報告書"
-                                     DirectCast(opened.Controls.Find("optShosaiFugoKbn0", True).Single(), RadioButton).Checked = True
-                                     DirectCast(opened.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
-                                     Application.DoEvents()
-                                 Finally
-                                     If opened IsNot Nothing AndAlso Not opened.IsDisposed Then opened.Close()
-                                     Application.DoEvents()
-                                     If opened IsNot Nothing AndAlso Not opened.IsDisposed Then opened.Dispose()
-                                     menu.Close()
-                                     Application.DoEvents()
-                                     RemoveHandler Application.ThreadException, onError
-                                 End Try
-                             End Sub)
+                Dim job As New BMenuJob(Function(f) False)
+                job.Run("mnuSpShosaiOutputSetteiInput", Sub(screen)
+                                                           DirectCast(screen.Controls.Find("txtShosaiSeizogenkaHyodai", True).Single(), JalnorexTextEditor).DBValue = "M4製造原価報告書"
+                                                           DirectCast(screen.Controls.Find("optShosaiFugoKbn0", True).Single(), RadioButton).Checked = True
+                                                           DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                                           Application.DoEvents()
+                                                       End Sub)
+                errors.AddRange(job.Errors)
                 stored = Read(con)
             Finally
                 Using cmd As New SqlCommand("UPDATE M_ZaiOutputStyle SET ShosaiSeizogenkaHyodai = @p2, ShosaiFugoKbn = @p3 WHERE JimushoID = @p0 AND NaibuID = @p1", con)
