@@ -9,6 +9,7 @@ Imports Jalnorex.Ixvorio.Framework.UI
 ''' and the era date field's own check and value.
 ''' Each case runs on the UI thread of a MenuThread (a running message loop that closes the message boxes it shows).
 ''' </summary>
+<Collection("Database")>
 Public Class FrameworkUITests
     Private ReadOnly ui As MenuJobTests.MenuThread = UiThread.Common
 

@@ -9,7 +9,7 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' prints the sale in the totals of its 課税標準額 sheet; each for April typed, printed by F9.
 ''' </summary>
 <Collection("Database")>
-Public Class X4ShTaxSheetJobTests
+Public Class ShTaxSheetJobTests
 
     <Fact>
     Public Sub ASaleShowsItsRateAndTotalsOnTheTaxSheets()

@@ -13,6 +13,7 @@ Imports Jalnorex.Ixvorio.Framework.UI
 ''' cells bound by DataField show and write back their column; InitSheet keeps the values it is called after.
 ''' Each case runs on the UI thread of a MenuThread.
 ''' </summary>
+<Collection("Database")>
 Public Class U1FrameworkUIRuleTests
     Private ReadOnly ui As MenuJobTests.MenuThread = UiThread.Common
 
