@@ -359,6 +359,11 @@ INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemNa
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'60', N'0', N'翌期', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'60', N'1', N'当期', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'60', N'2', N'前期', N'zai01', N'2026-04-01');
+-- the office's cash-flow plan items of the general business kind (GyoshuKbn '0', which 015 ZaiKbShikinguriInputResultDac
+-- reads for kinds 0, 2 and 3): the rows of 06-32's sheet
+INSERT INTO M_ZaiShikinGuriName (JimushoID, ShikinGuriCode, GyoshuKbn, ShikinGuriName, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'01', N'0', N'売上代金回収', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiShikinGuriName (JimushoID, ShikinGuriCode, GyoshuKbn, ShikinGuriName, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'02', N'0', N'仕入代金支払', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiShikinGuriName (JimushoID, ShikinGuriCode, GyoshuKbn, ShikinGuriName, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'03', N'0', N'諸経費支払', N'zai01', N'2026-04-01');
 
 -- the account master's choices (003 frmZaiMsKanjoKamokuInput / HojoKamokuInput / tekiyo screens show KbnNameItemName1 and
 -- store KbnNameItemID): input kind (KbnNameID 1: codes and names of 003 frmZaiMsShiwakeJishoZaimu2Input.vb:137-144),

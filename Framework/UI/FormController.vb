@@ -210,6 +210,12 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                 Prepare(fb, parent, holder, Nothing)
                 FindNode(fb).IsDialog = True
             End If
+            ' A dialog that names no place of its own opens where its parent stands, as ShowForm's screens do
+            ' (Mono's default place steps down with every form opened, so a tall print dialog ran past the screen).
+            If parent IsNot Nothing AndAlso form.StartPosition = FormStartPosition.WindowsDefaultLocation Then
+                form.StartPosition = FormStartPosition.Manual
+                form.Location = parent.Location
+            End If
             Try
                 Dim result As DialogResult = If(parent IsNot Nothing, form.ShowDialog(parent), form.ShowDialog())
                 Return result

@@ -53,4 +53,44 @@ Public Class J06KbJobTests
         Assert.Equal("40", shownAgain)
     End Sub
 
+    ''' <summary>
+    ''' 06-32 資金繰: 1000 typed in the first month of 売上代金回収 and 確認 save it, the screen opened again shows it; F9 opens
+    ''' the print dialog within the screen, which prints the list with the amount (PDF, F9).
+    ''' </summary>
+    <Fact>
+    Public Sub CashFlowAmountTypedIsSavedShownAgainAndPrinted()
+        Dim shownAgain As String = Nothing, dialog As Drawing.Rectangle, screenArea As Drawing.Rectangle
+        Dim job As New BMenuJob(Function(f)
+                                    dialog = f.Bounds
+                                    screenArea = Screen.FromControl(f).WorkingArea
+                                    DirectCast(f.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                    BMenuJob.Press(f, 9)
+                                    Return False
+                                End Function)
+        Dim report As String() = Nothing
+        Try
+            report = Printed.Reports("ZaiKbShikinguriOutputEdit",
+                Sub() job.Run("mnuKbShikinguriInput", Sub(screen)
+                                                          Dim sheet = DirectCast(screen.Controls.Find("shtShikinguriEntry", True).Single(), JalnorexSheetEx)
+                                                          sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(2, 0)
+                                                          sheet(2, 0).Value = 1000
+                                                          DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                                          Application.DoEvents()
+                                                          Dim again As Form = job.Open("mnuKbShikinguriInput")
+                                                          Dim sheetAgain = DirectCast(again.Controls.Find("shtShikinguriEntry", True).Single(), JalnorexSheetEx)
+                                                          shownAgain = sheetAgain(1, 0).Text & " " & sheetAgain.ColumnHeaders(2, 0).Caption & " " & sheetAgain(2, 0).Text
+                                                          BMenuJob.Press(again, 9)
+                                                      End Sub))
+        Finally
+            Using con As SqlConnection = Connection.Create("Pap05DB")
+                con.Open()
+                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShikinGuri WHERE JimushoID = '0001' AND NaibuID = 1")
+            End Using
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("売上代金回収 4月 1,000", shownAgain)
+        Assert.True(screenArea.Contains(dialog), dialog.ToString() & " in " & screenArea.ToString())
+        Assert.Contains("1,000", report.Single())
+    End Sub
+
 End Class
