@@ -11,6 +11,9 @@ INSERT INTO M_CmmJimushoInfo (JimushoID, NaibuID, JimushoName, ZeirishiHoujinKbn
 
 -- user
 INSERT INTO M_FwkUser (UserID, UserName, UserNameRyakusyo, ZaiUserSetteiMenuKbn, JimushoID, LastUpdateUserID, LastUpdateTime) VALUES (N'zai01', N'財務 太郎', N'財務', N'0', N'0001', N'zai01', N'2026-04-01');
+-- the program's own version history (M_FwkVersion): the subsystem 'Zai' at the data version the start gives its user
+-- (SubSystemVersion 0); the workbook outputs find their template folder Crf\Zai\<version> by it (075 ZaiKbLocalBenchmarkOutputEdit)
+INSERT INTO M_FwkVersion (SubSystemID, DataVersion, Revision, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai', 0, N'1', N'zai01', N'2026-04-01');
 
 -- the user signed in (the menu drops distributed-input rows of users not in T_FwkLoginUser)
 INSERT INTO T_FwkLoginUser (JimushoID, UserID, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'zai01', N'zai01', N'2026-04-01');
@@ -303,6 +306,9 @@ INSERT INTO M_ZaiOutputStyle (JimushoID, NaibuID, ShKeisanUchiZeigaiPLKamokuOutp
 -- amounts, earlier periods at their year-end ('0', 032/087 read month 13), trend base the period before, ratio on net sales;
 -- NULL left them no month, so 032 read a column 'HasseiGaku0' / 'Zandaka0' and the style screens refused to show
 UPDATE M_ZaiOutputStyle SET GokiBSZennnenOutput = N'0', GokiBSSuseiKijunNen = N'0', GokiBSKessanShiwakeKbn = 1, GokiBSTanniKbn = N'0', GokiPLZennnenOutput = N'0', GokiPLSuseiKijunNen = N'0', GokiPLKessanShiwakeKbn = 1, GokiPLTanniKbn = N'0', SankiPLZennnenOutput = N'0', SankiPLHasseiKbn = N'0', SankiPLSeizoGenkaKoseihiBunbo = N'0', SankiPLKessanShiwakeKbn = 1, SankiPLTanniKbn = N'0', BumonSankiHikakuSonnekiZenkiOutput = N'0', BumonSankiHikakuSonnekiSeizoGenkaKoseihiBunbo = N'0' WHERE JimushoID = N'0001' AND NaibuID = 1;
+-- the management analysis (06-41 frmZaiKbKeieiBunsekiOutput lists only the reports its output style ticks, 058
+-- frmZaiFw2KeieiBunsekiOutputList): its cover (named, with the list of reports) and the business survey, closing entries included
+UPDATE M_ZaiOutputStyle SET KbHyoshiOutputKbn = 1, KbHyoshiName = N'経営分析資料', KbHyoshiIchiranOutput = 1, KbEigyoShirabeOutputKbn = 1, KbEigyoShirabeKessanShiwakeKbn = 1 WHERE JimushoID = N'0001' AND NaibuID = 1;
 
 -- the client's closing statement (M_ZaiKessansho), as client creation makes it with nothing entered; 006 frmZaiKsInput
 -- writes its output settings into this row at Load;

@@ -93,4 +93,45 @@ Public Class J06KbJobTests
         Assert.Contains("1,000", report.Single())
     End Sub
 
+    ''' <summary>
+    ''' 06-41 経営分析資料 (its cover, named in the output style) and 06-42 決算書項目内容: April typed, PDF chosen, F9 prints
+    ''' the report the list offers.
+    ''' </summary>
+    <Theory>
+    <InlineData("mnuKbKeieiBunsekiOutput", "ZaiKbKeieiBunsekiOutputEdit", "uclFromOutputMonth uclToOutputMonth", "Title: 経営分析資料")>
+    <InlineData("mnuKbKessanKomokuOutput", "ZaiKbKessanKomokuOutputEdit", "uclOutputMonth", "KomonsakiName: サンプル商事株式会社")>
+    Public Sub AnalysisReportIsListedAndPrinted(menuID As String, reportClass As String, months As String, printed As String)
+        Dim result = J02GtOutputJobTests.Print(menuID, reportClass, months)
+        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
+        Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
+        Assert.Contains(printed, result.Text)
+    End Sub
+
+    ''' <summary>
+    ''' 06-45 ローカルベンチマーク: the list offers its report, so F9 asks no report of the user but where to save the book
+    ''' (a path typed into the save dialog); its workbook template stands in no part (README), and the screen says the Excel
+    ''' output failed for want of it instead of writing a book.
+    ''' </summary>
+    <Fact>
+    Public Sub LocalBenchmarkAsksWhereToSaveAndSaysWhyNoBookIsWritten()
+        Dim book As String = IO.Path.Combine(IO.Path.GetTempPath(), "J06LocalBenchmark.xlsm")
+        Dim listed As String = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If Not FtScreen.IsFileDialog(f) Then Return False
+                                    FtScreen.All(f).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = book
+                                    FtScreen.All(f).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save").PerformClick()
+                                    Return True
+                                End Function)
+        job.Run("mnuKbLocalBenchmark", Sub(screen)
+                                           Dim list = CType(screen, Jalnorex.Ixvorio.Zai.Fw.Report.frmZaiFwPrintShijiBase).ReportListSheet
+                                           listed = list.MaxRows & " " & list(0, 0).Text
+                                           BMenuJob.Press(screen, 9)
+                                       End Sub)
+        Assert.Equal("1 ZaiKbLocalBenchmarkOutputEdit", listed)
+        Assert.DoesNotContain(job.Messages, Function(m) m.Contains("印刷する帳表を指定してください"))
+        Assert.Contains(job.Messages, Function(m) m.Contains("Save as type"))
+        Assert.Contains(job.Messages, Function(m) m.Contains("エクセル出力時にエラーが発生しました") AndAlso m.Contains("ZaiKbLocalBenchmarkOutputEdit.exl"))
+        Assert.False(IO.File.Exists(book))
+    End Sub
+
 End Class

@@ -51,7 +51,10 @@ Namespace Evrilix.Fw.Report
         Public Sub New()
             ' If the ProgID is not registered, GetTypeFromProgID returns Nothing and
             ' CreateInstance throws.
-            xlsApp = Activator.CreateInstance(Type.GetTypeFromProgID("Excel.Application"))
+            ' Mono activates no COM class: there the class registered under that ProgID is taken from the Excel stand-in
+            ' assembly (ExcelCreator) beside the program.
+            xlsApp = Activator.CreateInstance(If(Type.GetType("Mono.Runtime") Is Nothing, Type.GetTypeFromProgID("Excel.Application"),
+                Assembly.Load("ExcelCreator").GetTypes().First(Function(t) t.GetCustomAttributes(GetType(ProgIdAttribute), False).Cast(Of ProgIdAttribute)().Any(Function(a) a.Value = "Excel.Application"))))
             xlsBooks = xlsApp.GetType.InvokeMember("WorkBooks", BindingFlags.GetProperty, Nothing, xlsApp, Nothing)
         End Sub
 
