@@ -210,11 +210,16 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                 Prepare(fb, parent, holder, Nothing)
                 FindNode(fb).IsDialog = True
             End If
-            ' A dialog that names no place of its own opens where its parent stands, as ShowForm's screens do
-            ' (Mono's default place steps down with every form opened, so a tall print dialog ran past the screen).
+            ' A dialog that names no place of its own opens where its parent stands, as ShowForm's screens do, moved as far
+            ' as it must to stay on the parent's screen once Load has sized it (Mono's default place steps down with every
+            ' form opened, so a tall print dialog ran past the screen).
             If parent IsNot Nothing AndAlso form.StartPosition = FormStartPosition.WindowsDefaultLocation Then
                 form.StartPosition = FormStartPosition.Manual
-                form.Location = parent.Location
+                AddHandler form.Load, Sub()
+                                          Dim area As Rectangle = Screen.FromControl(parent).WorkingArea
+                                          form.Location = New Point(Math.Max(area.Left, Math.Min(parent.Left, area.Right - form.Width)),
+                                                                    Math.Max(area.Top, Math.Min(parent.Top, area.Bottom - form.Height)))
+                                      End Sub
             End If
             Try
                 Dim result As DialogResult = If(parent IsNot Nothing, form.ShowDialog(parent), form.ShowDialog())

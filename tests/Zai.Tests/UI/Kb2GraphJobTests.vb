@@ -72,7 +72,8 @@ Public Class KbKeieiBunsekiGraphJobTests
         Directory.CreateDirectory(dir)
         Dim edits As String() = {"ZaiKbHikakuSonnekiBunkitenOutputEdit", "ZaiKbZChartOutputEdit"}
         Dim before As String() = edits.SelectMany(Function(e) Directory.GetFiles(dir, e & "-*")).ToArray()
-        Dim style As Object()() = {New Object() {"M_ZaiOutputStyle", "KbBunkiGraphOutputKbn", True}, New Object() {"M_ZaiOutputStyle", "KbZchartGraphOutputKbn", True}}
+        Dim style As Object()() = {New Object() {"M_ZaiOutputStyle", "KbBunkiGraphOutputKbn", True}, New Object() {"M_ZaiOutputStyle", "KbZchartGraphOutputKbn", True},
+                                   New Object() {"M_ZaiOutputStyle", "KbHyoshiOutputKbn", False}, New Object() {"M_ZaiOutputStyle", "KbEigyoShirabeOutputKbn", False}}
         Dim job As New BMenuJob(Function(f) False)
         KcBasicCheckJobTests.WithSales(Sub() ClientSettings.Run(style, Sub() job.Run("mnuKbKeieiBunsekiOutput", Sub(screen)
                                                                                                                 For Each box As String In {"uclFromOutputMonth", "uclToOutputMonth"}
