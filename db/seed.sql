@@ -11,6 +11,9 @@ INSERT INTO M_CmmJimushoInfo (JimushoID, NaibuID, JimushoName, ZeirishiHoujinKbn
 
 -- user
 INSERT INTO M_FwkUser (UserID, UserName, UserNameRyakusyo, ZaiUserSetteiMenuKbn, JimushoID, LastUpdateUserID, LastUpdateTime) VALUES (N'zai01', N'財務 太郎', N'財務', N'0', N'0001', N'zai01', N'2026-04-01');
+-- the program's own version history (M_FwkVersion): the subsystem 'Zai' at the data version the start gives its user
+-- (SubSystemVersion 0); the workbook outputs find their template folder Crf\Zai\<version> by it (075 ZaiKbLocalBenchmarkOutputEdit)
+INSERT INTO M_FwkVersion (SubSystemID, DataVersion, Revision, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai', 0, N'1', N'zai01', N'2026-04-01');
 
 -- the user signed in (the menu drops distributed-input rows of users not in T_FwkLoginUser)
 INSERT INTO T_FwkLoginUser (JimushoID, UserID, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'zai01', N'zai01', N'2026-04-01');
@@ -303,6 +306,9 @@ INSERT INTO M_ZaiOutputStyle (JimushoID, NaibuID, ShKeisanUchiZeigaiPLKamokuOutp
 -- amounts, earlier periods at their year-end ('0', 032/087 read month 13), trend base the period before, ratio on net sales;
 -- NULL left them no month, so 032 read a column 'HasseiGaku0' / 'Zandaka0' and the style screens refused to show
 UPDATE M_ZaiOutputStyle SET GokiBSZennnenOutput = N'0', GokiBSSuseiKijunNen = N'0', GokiBSKessanShiwakeKbn = 1, GokiBSTanniKbn = N'0', GokiPLZennnenOutput = N'0', GokiPLSuseiKijunNen = N'0', GokiPLKessanShiwakeKbn = 1, GokiPLTanniKbn = N'0', SankiPLZennnenOutput = N'0', SankiPLHasseiKbn = N'0', SankiPLSeizoGenkaKoseihiBunbo = N'0', SankiPLKessanShiwakeKbn = 1, SankiPLTanniKbn = N'0', BumonSankiHikakuSonnekiZenkiOutput = N'0', BumonSankiHikakuSonnekiSeizoGenkaKoseihiBunbo = N'0' WHERE JimushoID = N'0001' AND NaibuID = 1;
+-- the management analysis (06-41 frmZaiKbKeieiBunsekiOutput lists only the reports its output style ticks, 058
+-- frmZaiFw2KeieiBunsekiOutputList): its cover (named, with the list of reports) and the business survey, closing entries included
+UPDATE M_ZaiOutputStyle SET KbHyoshiOutputKbn = 1, KbHyoshiName = N'経営分析資料', KbHyoshiIchiranOutput = 1, KbEigyoShirabeOutputKbn = 1, KbEigyoShirabeKessanShiwakeKbn = 1 WHERE JimushoID = N'0001' AND NaibuID = 1;
 
 -- the client's closing statement (M_ZaiKessansho), as client creation makes it with nothing entered; 006 frmZaiKsInput
 -- writes its output settings into this row at Load;
@@ -359,6 +365,11 @@ INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemNa
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'60', N'0', N'翌期', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'60', N'1', N'当期', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'60', N'2', N'前期', N'zai01', N'2026-04-01');
+-- the office's cash-flow plan items of the general business kind (GyoshuKbn '0', which 015 ZaiKbShikinguriInputResultDac
+-- reads for kinds 0, 2 and 3): the rows of 06-32's sheet
+INSERT INTO M_ZaiShikinGuriName (JimushoID, ShikinGuriCode, GyoshuKbn, ShikinGuriName, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'01', N'0', N'売上代金回収', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiShikinGuriName (JimushoID, ShikinGuriCode, GyoshuKbn, ShikinGuriName, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'02', N'0', N'仕入代金支払', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiShikinGuriName (JimushoID, ShikinGuriCode, GyoshuKbn, ShikinGuriName, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'03', N'0', N'諸経費支払', N'zai01', N'2026-04-01');
 
 -- the account master's choices (003 frmZaiMsKanjoKamokuInput / HojoKamokuInput / tekiyo screens show KbnNameItemName1 and
 -- store KbnNameItemID): input kind (KbnNameID 1: codes and names of 003 frmZaiMsShiwakeJishoZaimu2Input.vb:137-144),

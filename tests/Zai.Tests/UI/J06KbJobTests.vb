@@ -53,4 +53,85 @@ Public Class J06KbJobTests
         Assert.Equal("40", shownAgain)
     End Sub
 
+    ''' <summary>
+    ''' 06-32 資金繰: 1000 typed in the first month of 売上代金回収 and 確認 save it, the screen opened again shows it; F9 opens
+    ''' the print dialog within the screen, which prints the list with the amount (PDF, F9).
+    ''' </summary>
+    <Fact>
+    Public Sub CashFlowAmountTypedIsSavedShownAgainAndPrinted()
+        Dim shownAgain As String = Nothing, dialog As Drawing.Rectangle, screenArea As Drawing.Rectangle
+        Dim job As New BMenuJob(Function(f)
+                                    dialog = f.Bounds
+                                    screenArea = Screen.FromControl(f).WorkingArea
+                                    DirectCast(f.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                    BMenuJob.Press(f, 9)
+                                    Return False
+                                End Function)
+        Dim report As String() = Nothing
+        Try
+            report = Printed.Reports("ZaiKbShikinguriOutputEdit",
+                Sub() job.Run("mnuKbShikinguriInput", Sub(screen)
+                                                          Dim sheet = DirectCast(screen.Controls.Find("shtShikinguriEntry", True).Single(), JalnorexSheetEx)
+                                                          sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(2, 0)
+                                                          sheet(2, 0).Value = 1000
+                                                          DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                                          Application.DoEvents()
+                                                          Dim again As Form = job.Open("mnuKbShikinguriInput")
+                                                          Dim sheetAgain = DirectCast(again.Controls.Find("shtShikinguriEntry", True).Single(), JalnorexSheetEx)
+                                                          shownAgain = sheetAgain(1, 0).Text & " " & sheetAgain.ColumnHeaders(2, 0).Caption & " " & sheetAgain(2, 0).Text
+                                                          BMenuJob.Press(again, 9)
+                                                      End Sub))
+        Finally
+            Using con As SqlConnection = Connection.Create("Pap05DB")
+                con.Open()
+                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShikinGuri WHERE JimushoID = '0001' AND NaibuID = 1")
+            End Using
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("売上代金回収 4月 1,000", shownAgain)
+        Assert.True(screenArea.Contains(dialog), dialog.ToString() & " in " & screenArea.ToString())
+        Assert.Contains("1,000", report.Single())
+    End Sub
+
+    ''' <summary>
+    ''' 06-41 経営分析資料 (its cover, named in the output style) and 06-42 決算書項目内容: April typed, PDF chosen, F9 prints
+    ''' the report the list offers.
+    ''' </summary>
+    <Theory>
+    <InlineData("mnuKbKeieiBunsekiOutput", "ZaiKbKeieiBunsekiOutputEdit", "uclFromOutputMonth uclToOutputMonth", "Title: 経営分析資料")>
+    <InlineData("mnuKbKessanKomokuOutput", "ZaiKbKessanKomokuOutputEdit", "uclOutputMonth", "KomonsakiName: サンプル商事株式会社")>
+    Public Sub AnalysisReportIsListedAndPrinted(menuID As String, reportClass As String, months As String, printed As String)
+        Dim result = J02GtOutputJobTests.Print(menuID, reportClass, months)
+        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
+        Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
+        Assert.Contains(printed, result.Text)
+    End Sub
+
+    ''' <summary>
+    ''' 06-45 ローカルベンチマーク: the list offers its report, so F9 asks no report of the user but where to save the book
+    ''' (a path typed into the save dialog); its workbook template stands in no part (README), and the screen says the Excel
+    ''' output failed for want of it instead of writing a book.
+    ''' </summary>
+    <Fact>
+    Public Sub LocalBenchmarkAsksWhereToSaveAndSaysWhyNoBookIsWritten()
+        Dim book As String = IO.Path.Combine(IO.Path.GetTempPath(), "J06LocalBenchmark.xlsm")
+        Dim listed As String = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If Not FtScreen.IsFileDialog(f) Then Return False
+                                    FtScreen.All(f).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = book
+                                    FtScreen.All(f).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save").PerformClick()
+                                    Return True
+                                End Function)
+        job.Run("mnuKbLocalBenchmark", Sub(screen)
+                                           Dim list = CType(screen, Jalnorex.Ixvorio.Zai.Fw.Report.frmZaiFwPrintShijiBase).ReportListSheet
+                                           listed = list.MaxRows & " " & list(0, 0).Text
+                                           BMenuJob.Press(screen, 9)
+                                       End Sub)
+        Assert.Equal("1 ZaiKbLocalBenchmarkOutputEdit", listed)
+        Assert.DoesNotContain(job.Messages, Function(m) m.Contains("印刷する帳表を指定してください"))
+        Assert.Contains(job.Messages, Function(m) m.Contains("Save as type"))
+        Assert.Contains(job.Messages, Function(m) m.Contains("エクセル出力時にエラーが発生しました") AndAlso m.Contains("ZaiKbLocalBenchmarkOutputEdit.exl"))
+        Assert.False(IO.File.Exists(book))
+    End Sub
+
 End Class
