@@ -11,22 +11,41 @@ Imports Jalnorex.Ixvorio.Framework.UI
 <Collection("Database")>
 Public Class PMsPage01JobTests
 
-    ''' <summary>01-32: the account list shows its columns; the code typed into the head-search box moves to its row.</summary>
+    ''' <summary>
+    ''' 01-32: the account list shows its columns; the code typed into the head-search box moves to its row; a name typed
+    ''' over it is saved by 確認 and shown again when the screen is reopened from the menu.
+    ''' </summary>
     <Fact>
-    Public Sub AccountCodeTypedFindsItsRow()
-        Dim headers As String = Nothing, found As String = Nothing
+    Public Sub AccountRenamedIsSavedAndShownAgain()
+        Dim headers As String = Nothing, found As String = Nothing, shownAgain As String = Nothing
+        Dim find = Function(screen As Form) As Sheet
+                       Dim code As Control = screen.Controls.Find("uclAtamaDashiKamokuCode", True).Single()
+                       code.Text = "131"
+                       Validated(code)
+                       Return DirectCast(screen.Controls.Find("shtKanjoKamoku", True).Single(), Sheet)
+                   End Function
         Dim job As New BMenuJob(Function(f) False)
-        job.Run("mnuMsKanjoKamokuInput", Sub(screen)
-                                             Dim sheet = DirectCast(screen.Controls.Find("shtKanjoKamoku", True).Single(), Sheet)
-                                             headers = String.Join(",", Enumerable.Range(0, 3).Select(Function(i) sheet.Columns(i).Caption))
-                                             Dim code As Control = screen.Controls.Find("uclAtamaDashiKamokuCode", True).Single()
-                                             code.Text = "131"
-                                             Validated(code)
-                                             found = sheet(1, sheet.ActivePosition.Row).Text & " " & sheet(2, sheet.ActivePosition.Row).Text
-                                         End Sub)
+        Try
+            job.Run("mnuMsKanjoKamokuInput", Sub(screen)
+                                                 Dim sheet As Sheet = find(screen)
+                                                 headers = String.Join(",", Enumerable.Range(0, 3).Select(Function(i) sheet.Columns(i).Caption))
+                                                 Dim row As Integer = sheet.ActivePosition.Row
+                                                 found = sheet(1, row).Text & " " & sheet(2, row).Text
+                                                 TypeInto(sheet, row, 2, "普通預金Ａ")
+                                                 DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                                 Application.DoEvents()
+                                                 Dim again As Form = job.Open("mnuMsKanjoKamokuInput")
+                                                 sheet = find(again)
+                                                 shownAgain = sheet(2, sheet.ActivePosition.Row).Text
+                                             End Sub)
+        Finally
+            Db.Exec("UPDATE M_ZaiKanjoKamoku SET KamokuName = @p0, HyojiName = @p0 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuCode = 131", "普通預金")
+            Db.Exec("DELETE FROM M_ZaiHistoryMaster WHERE JimushoID = '0001' AND NaibuID = 1 AND MasterKbn = '0' AND KamokuNaibuID = 2")
+        End Try
         Assert.Empty(job.Errors)
         Assert.Equal("使用,科目コード,科目名", headers)
         Assert.Equal("131 普通預金", found)
+        Assert.Equal("普通預金Ａ", shownAgain)
     End Sub
 
     ''' <summary>01-34: a summary typed for an account on the association page, then 次へ: the next page opens and the summary is stored.</summary>
