@@ -13,10 +13,11 @@ Public Class PMsPage01JobTests
 
     ''' <summary>
     ''' 01-32: the account list shows its columns; the code typed into the head-search box moves to its row; a name typed
-    ''' over it is saved by 確認 and shown again when the screen is reopened from the menu.
+    ''' over it is saved by 確認 and shown again when the screen is reopened from the menu; F9's print screen prints the
+    ''' account list (PDF).
     ''' </summary>
     <Fact>
-    Public Sub AccountRenamedIsSavedAndShownAgain()
+    Public Sub AccountRenamedIsSavedAndTheListPrinted()
         Dim headers As String = Nothing, found As String = Nothing, shownAgain As String = Nothing
         Dim find = Function(screen As Form) As Sheet
                        Dim code As Control = screen.Controls.Find("uclAtamaDashiKamokuCode", True).Single()
@@ -24,9 +25,15 @@ Public Class PMsPage01JobTests
                        Validated(code)
                        Return DirectCast(screen.Controls.Find("shtKanjoKamoku", True).Single(), Sheet)
                    End Function
-        Dim job As New BMenuJob(Function(f) False)
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiMsKanjoKamokuOutput" Then Return False
+                                    DirectCast(f.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                    BMenuJob.Press(f, 9)
+                                    Return False
+                                End Function)
+        Dim reports As String() = Nothing
         Try
-            job.Run("mnuMsKanjoKamokuInput", Sub(screen)
+            reports = Printed.Reports("ZaiMsKanjoKamokuOutputEdit", Sub() job.Run("mnuMsKanjoKamokuInput", Sub(screen)
                                                  Dim sheet As Sheet = find(screen)
                                                  headers = String.Join(",", Enumerable.Range(0, 3).Select(Function(i) sheet.Columns(i).Caption))
                                                  Dim row As Integer = sheet.ActivePosition.Row
@@ -37,7 +44,8 @@ Public Class PMsPage01JobTests
                                                  Dim again As Form = job.Open("mnuMsKanjoKamokuInput")
                                                  sheet = find(again)
                                                  shownAgain = sheet(2, sheet.ActivePosition.Row).Text
-                                             End Sub)
+                                                 BMenuJob.Press(again, 9)
+                                             End Sub))
         Finally
             Db.Exec("UPDATE M_ZaiKanjoKamoku SET KamokuName = @p0, HyojiName = @p0 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuCode = 131", "普通預金")
             Db.Exec("DELETE FROM M_ZaiHistoryMaster WHERE JimushoID = '0001' AND NaibuID = 1 AND MasterKbn = '0' AND KamokuNaibuID = 2")
@@ -46,6 +54,9 @@ Public Class PMsPage01JobTests
         Assert.Equal("使用,科目コード,科目名", headers)
         Assert.Equal("131 普通預金", found)
         Assert.Equal("普通預金Ａ", shownAgain)
+        Dim text As String = Assert.Single(reports)
+        Assert.Contains("勘　定　科　目　一　覧　表", text)
+        Assert.Contains("売上高", text)
     End Sub
 
     ''' <summary>01-34: a summary typed for an account on the association page, then 次へ: the next page opens and the summary is stored.</summary>
