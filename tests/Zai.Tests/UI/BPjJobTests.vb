@@ -166,6 +166,40 @@ Public Class BPjJobTests
         Assert.Equal(before, Db.Scalar("SELECT ChohyoNameYosan FROM M_ZaiProjectChohyoName WHERE JimushoID = '0001' AND NaibuID = 1"))
     End Sub
 
+    ''' <summary>The budget job (frmZaiPjYosanInput): an amount typed on 611 is stored as the screen closes and shown again.</summary>
+    <Fact>
+    Public Sub YosanInputKeepsTheTypedBudgetOfTheProject()
+        Dim shown As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        WithProject(False, Sub()
+                               For Each typing As Boolean In {True, False}
+                                   job.Run("mnuPjYosanInput", Sub(screen)
+                                                                  Dim code As Control = Find(Of Control)(screen, "uclProjectCode").Controls.Find("txtBumonCode", True).Single()
+                                                                  code.Text = "B62"
+                                                                  Validated(code)
+                                                                  Dim sheet = Find(Of JalnorexSheetEx)(screen, "shtProjectYosan")
+                                                                  For row As Integer = 0 To sheet.MaxRows - 1
+                                                                      If sheet(0, row).Text <> "611" Then Continue For
+                                                                      If typing Then
+                                                                          sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(2, row)
+                                                                          sheet.EditState = True
+                                                                          sheet.Controls.OfType(Of DataGridView)().Single().EditingControl.Text = "60000"
+                                                                          sheet.EditState = False
+                                                                          Application.DoEvents()
+                                                                      Else
+                                                                          shown = sheet(2, row).Text
+                                                                      End If
+                                                                  Next
+                                                                  screen.Close()
+                                                                  Application.DoEvents()
+                                                              End Sub, behindCheck:=True)
+                               Next
+                               Assert.Empty(job.Errors)
+                               Assert.Equal(60000D, CDec(Db.Scalar("SELECT YosanGaku FROM M_ZaiProjectYosan WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0 AND KamokuNaibuID = 6", BumonNaibuID)))
+                               Assert.Equal("60,000", shown)
+                           End Sub)
+    End Sub
+
     ''' <summary>Writes the project (and, with figures, its budget and April purchase), runs the body, removes them and what the jobs stored.</summary>
     Private Shared Sub WithProject(withFigures As Boolean, body As Action)
         Dim balances As Integer = CInt(Db.Scalar("SELECT COUNT(*) FROM M_ZaiKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1"))
