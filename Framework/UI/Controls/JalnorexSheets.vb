@@ -677,12 +677,18 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                 If DataMember = "" AndAlso ds.Tables.Count > 0 Then view = ds.Tables(0).DefaultView
             End If
             If view Is Nothing OrElse mRow < 0 OrElse mRow >= view.Count Then Return
+            ' all the cells are read before the record is written: a written sort column moves the record in a sorted view
+            ' (and the list is filled again from it)
+            Dim record As DataRowView = view(mRow), values As New Dictionary(Of String, Object)()
             For Each col As DataColumn In view.Table.Columns
                 ' the cell whose DataField names the column, else the cell of that name
                 Dim p As Point = Template.Cells.GetDataFieldIndex(col.ColumnName)
                 If col.ReadOnly OrElse (p.X < 0 AndAlso Not Template.Cells.HasKey(col.ColumnName)) Then Continue For
                 Dim v As Object = If(p.X >= 0, Me(mRow, p.X, p.Y), Me(mRow, col.ColumnName)).Value
-                view(mRow)(col.ColumnName) = If(v Is Nothing OrElse (TypeOf v Is String AndAlso CStr(v) = "" AndAlso col.DataType IsNot GetType(String)), DBNull.Value, v)
+                values(col.ColumnName) = If(v Is Nothing OrElse (TypeOf v Is String AndAlso CStr(v) = "" AndAlso col.DataType IsNot GetType(String)), DBNull.Value, v)
+            Next
+            For Each value As KeyValuePair(Of String, Object) In values
+                record(value.Key) = value.Value
             Next
         End Sub
 

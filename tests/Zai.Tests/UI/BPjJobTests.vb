@@ -200,6 +200,43 @@ Public Class BPjJobTests
                            End Sub)
     End Sub
 
+    ''' <summary>The allocation job (frmZaiPjHaifusakiInput): an indirect-cost department typed on a blank line (name, then code: the code sorts the line into place) is stored as the screen closes and shown again.</summary>
+    <Fact>
+    Public Sub HaifusakiInputKeepsTheTypedIndirectCostDepartment()
+        Dim shown As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            For Each typing As Boolean In {True, False}
+                job.Run("mnuPjHaifusakiInput", Sub(screen)
+                                                   Dim sheet = Find(Of JalnorexMultiRowSheetEx)(screen, "dgdKansetsuhi")
+                                                   Dim view As DataGridView = sheet.Controls.OfType(Of DataGridView)().Single()
+                                                   For row As Integer = 0 To sheet.MaxMRows - 1
+                                                       If typing AndAlso sheet(row, 0, 0).Text.Trim() = "" Then
+                                                           For Each typed In {New With {.Column = 1, .Text = "B62間接費"}, New With {.Column = 0, .Text = "B63"}}
+                                                               sheet.ActivePosition = New GrapeCity.Win.ElTabelle.MPosition(row, typed.Column, 0)
+                                                               sheet.EditState = True
+                                                               view.EditingControl.Text = typed.Text
+                                                               sheet.EditState = False
+                                                               Application.DoEvents()
+                                                           Next
+                                                           Exit For
+                                                       ElseIf Not typing AndAlso sheet(row, 0, 0).Text.Trim() = "B63" Then
+                                                           shown = sheet(row, 1, 0).Text
+                                                       End If
+                                                   Next
+                                                   screen.Close()
+                                                   Application.DoEvents()
+                                               End Sub, behindCheck:=True)
+            Next
+            Assert.Empty(job.Errors)
+            Assert.Equal("B62間接費", Db.Scalar("SELECT BumonName FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonCode = 'B63' AND KyotsuhiBumon = '6'"))
+            Assert.Equal("B62間接費", shown)
+        Finally
+            Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonCode = 'B63'")
+            Db.Exec("DELETE FROM M_ZaiHistoryMaster WHERE JimushoID = '0001' AND NaibuID = 1 AND Code = 'B63' AND MasterKbn = '5'")
+        End Try
+    End Sub
+
     ''' <summary>Writes the project (and, with figures, its budget and April purchase), runs the body, removes them and what the jobs stored.</summary>
     Private Shared Sub WithProject(withFigures As Boolean, body As Action)
         Dim balances As Integer = CInt(Db.Scalar("SELECT COUNT(*) FROM M_ZaiKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1"))
