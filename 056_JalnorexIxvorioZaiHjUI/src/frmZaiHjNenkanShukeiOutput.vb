@@ -66,12 +66,12 @@ Public Class frmZaiHjNenkanShukeiOutput
             Dim bgw As New ZaiFwBasicInfoLogicGW
             bmd = bgw.GetBasicInfoData(Me.UserContext)
             ' Presets the month only when a last processing month exists (0 means none) and it is
-            ' valid for ZENKI, the period of the default-checked optOutputKbn0. Otherwise the
+            ' valid for TOKI, the period of the default-checked optOutputKbn0. Otherwise the
             ' month stays empty. This reads row 0 of the basic info; any error is caught below.
             If Not bmd.M_ZaiBasicInfo(0).IsSaishuShoriTsukiTokiNull Then
                 If bmd.M_ZaiBasicInfo(0).SaishuShoriTsukiToki <> ShoriTsukiNashi Then
                     Dim tcalc As New ZaiFwTsukisuCalcLogicGW
-                    If Not tcalc.HasTsukiInputCheck(Me.UserContext, ZaiFwConst.KiKbn.ZENKI, bmd.M_ZaiBasicInfo(0).SaishuShoriTsukiToki) Then
+                    If Not tcalc.HasTsukiInputCheck(Me.UserContext, ZaiFwConst.KiKbn.TOKI, bmd.M_ZaiBasicInfo(0).SaishuShoriTsukiToki) Then
                         uclOutputMonth.Value = Nothing
                     Else
                         uclOutputMonth.Value = CStr(bmd.M_ZaiBasicInfo(0).SaishuShoriTsukiToki)
@@ -91,13 +91,13 @@ Public Class frmZaiHjNenkanShukeiOutput
     ''' <summary>
     ''' The month editor's period must follow this button so its guide and checks use the same
     ''' period as CheckOutputMonthKikbn and SetZaiHjNenkanShukeiInputData. All three places map
-    ''' optOutputKbn0 to ZENKI and optOutputKbn1 to TOKI and must stay in step.
+    ''' optOutputKbn0 (当期) to TOKI and optOutputKbn1 (翌期) to YOKUKI and must stay in step.
     ''' </summary>
     Private Sub optOutputKbn0_CheckedChanged(sender As Object, e As EventArgs) Handles optOutputKbn0.CheckedChanged
         If optOutputKbn0.Checked Then
-            uclOutputMonth.KiKbn = ZaiFwConst.KiKbn.ZENKI
-        Else
             uclOutputMonth.KiKbn = ZaiFwConst.KiKbn.TOKI
+        Else
+            uclOutputMonth.KiKbn = ZaiFwConst.KiKbn.YOKUKI
         End If
     End Sub
 
@@ -269,9 +269,9 @@ Public Class frmZaiHjNenkanShukeiOutput
 
         '期区分
         If optOutputKbn0.Checked Then
-            returnObject.KiKbn = CInt(ZaiFwConst.KiKbn.ZENKI)
-        ElseIf optOutputKbn1.Checked Then
             returnObject.KiKbn = CInt(ZaiFwConst.KiKbn.TOKI)
+        ElseIf optOutputKbn1.Checked Then
+            returnObject.KiKbn = CInt(ZaiFwConst.KiKbn.YOKUKI)
         Else
             ' Each option group must have one button checked; otherwise the input data is not
             ' built and the F9 handler shows the error.
@@ -351,9 +351,9 @@ Public Class frmZaiHjNenkanShukeiOutput
         ' 出力月の範囲チェック
         Dim kikbn As Integer = -1
         If optOutputKbn0.Checked Then
-            kikbn = ZaiFwConst.KiKbn.ZENKI
-        ElseIf optOutputKbn1.Checked Then
             kikbn = ZaiFwConst.KiKbn.TOKI
+        ElseIf optOutputKbn1.Checked Then
+            kikbn = ZaiFwConst.KiKbn.YOKUKI
         End If
         ' With neither period button checked, kikbn stays -1 and the month range check is skipped.
         If -1 < kikbn Then
