@@ -1497,10 +1497,11 @@ GO
 -- UF_ZaiShGetDenpyoShukeiBase: the consumption-tax totals of the vouchers dated @FromDate-@ToDate
 -- (UF_ZaiShGetShiwakeZeiMeisai; settlement vouchers when @IsKessan is '1'; the error vouchers of @ErrorSerialNumber left
 -- out) per tax category and rate, in the columns of C_ZaiTotalShohizeiDenpyoKekkaInfo / C_ZaiYosokuTotalShohizeiInfo:
--- ZeikomiKingaku the amounts with their tax (an amount whose tax is kept apart, InputKbn '1', plus that tax),
--- ZeigakuKingaku the tax, ZeinukiKingaku the amounts without it; FurikaegozeinukiKingaku and FurikaeshohizeiKingaku the
--- same after the tax has been moved out (the journal keeps the tax on each side, so they equal ZeinukiKingaku and
--- ZeigakuKingaku); SonotaKingakku 0. Categories 0 (outside the tax) are left out. IsAfterKeikasochi is 0: no transitional
+-- as the callers read them (the calculation's A, B, C; the forecast's (A * 100 / (100 + rate)) + B, or (A + B + C) as
+-- amounts with their tax): ZeikomiKingaku the amounts entered with their tax in (InputKbn other than '1'),
+-- ZeinukiKingaku the amounts whose tax is kept apart (InputKbn '1') and ZeigakuKingaku that kept-apart tax; each amount
+-- in one of them only. FurikaegozeinukiKingaku and FurikaeshohizeiKingaku: every amount without its tax and every tax,
+-- after the tax has been moved out (the journal keeps the tax on each side); SonotaKingakku 0. Categories 0 (outside the tax) are left out. IsAfterKeikasochi is 0: no transitional
 -- measure is kept in the journal. @YosokuKbn is taken and not used: both lists have these columns.
 CREATE FUNCTION UF_ZaiShGetDenpyoShukeiBase (@JimushoID nvarchar(20), @NaibuID int, @ToJigyoNendo datetime, @FromDate datetime,
     @ToDate datetime, @IsKessan nvarchar(2), @YosokuKbn int, @ErrorSerialNumber nvarchar(max))
@@ -1508,9 +1509,9 @@ RETURNS TABLE
 AS
 RETURN (
     SELECT M.KazeiKbn, ISNULL(M.ZeiritsuKbn, '') AS ZeiritsuKbn, M.Zeiritsu, CAST(0 AS bit) AS IsAfterKeikasochi,
-           SUM(M.Kingaku + CASE WHEN M.InputKbn = '1' THEN M.Zeigaku ELSE 0 END) AS ZeikomiKingaku,
-           SUM(M.Kingaku - CASE WHEN M.InputKbn = '1' THEN 0 ELSE M.Zeigaku END) AS ZeinukiKingaku,
-           SUM(M.Zeigaku) AS ZeigakuKingaku,
+           SUM(CASE WHEN M.InputKbn = '1' THEN 0 ELSE M.Kingaku END) AS ZeikomiKingaku,
+           SUM(CASE WHEN M.InputKbn = '1' THEN M.Kingaku ELSE 0 END) AS ZeinukiKingaku,
+           SUM(CASE WHEN M.InputKbn = '1' THEN M.Zeigaku ELSE 0 END) AS ZeigakuKingaku,
            SUM(M.Kingaku - CASE WHEN M.InputKbn = '1' THEN 0 ELSE M.Zeigaku END) AS FurikaegozeinukiKingaku,
            SUM(M.Zeigaku) AS FurikaeshohizeiKingaku,
            0 AS SonotaKingakku
@@ -1690,7 +1691,7 @@ CREATE PROCEDURE UP_ZaiShKamikiKazeiUriageKyuyoShiharaiShukei
     @ShoriKbn nvarchar(2),
     @UserID nvarchar(20)
 AS
-SELECT ISNULL((SELECT SUM(CASE WHEN B.KazeiKbn BETWEEN 20 AND 26 THEN -B.ZeinukiKingaku ELSE B.ZeinukiKingaku END)
+SELECT ISNULL((SELECT SUM(CASE WHEN B.KazeiKbn BETWEEN 20 AND 26 THEN -B.FurikaegozeinukiKingaku ELSE B.FurikaegozeinukiKingaku END)
                  FROM UF_ZaiShGetDenpyoShukeiBase(@JimushoID, @NaibuID, NULL,
                           (SELECT CAST(K.FromJigyoNendo AS datetime) FROM M_CmmKomonsakiInfo AS K WHERE K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID),
                           (SELECT DATEADD(day, -1, DATEADD(month, 6, CAST(K.FromJigyoNendo AS datetime))) FROM M_CmmKomonsakiInfo AS K WHERE K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID),
@@ -1716,9 +1717,9 @@ CREATE PROCEDURE UP_ZaiShGetKentoShukei
     @JimushoID nvarchar(20),
     @NaibuID int
 AS
-SELECT ISNULL(SUM(CASE WHEN B.KazeiKbn BETWEEN 10 AND 16 THEN B.ZeinukiKingaku WHEN B.KazeiKbn BETWEEN 20 AND 26 THEN -B.ZeinukiKingaku ELSE 0 END), 0) AS KazeiUriage,
-       ISNULL(SUM(CASE WHEN B.KazeiKbn % 100 IN (40, 44, 50, 54, 60, 64) THEN B.ZeinukiKingaku
-                       WHEN B.KazeiKbn % 100 IN (41, 51, 61) THEN -B.ZeinukiKingaku ELSE 0 END), 0) AS KazeiShiire
+SELECT ISNULL(SUM(CASE WHEN B.KazeiKbn BETWEEN 10 AND 16 THEN B.FurikaegozeinukiKingaku WHEN B.KazeiKbn BETWEEN 20 AND 26 THEN -B.FurikaegozeinukiKingaku ELSE 0 END), 0) AS KazeiUriage,
+       ISNULL(SUM(CASE WHEN B.KazeiKbn % 100 IN (40, 44, 50, 54, 60, 64) THEN B.FurikaegozeinukiKingaku
+                       WHEN B.KazeiKbn % 100 IN (41, 51, 61) THEN -B.FurikaegozeinukiKingaku ELSE 0 END), 0) AS KazeiShiire
   FROM UF_ZaiShGetDenpyoShukeiBase(@JimushoID, @NaibuID, NULL,
            (SELECT CAST(K.FromJigyoNendo AS datetime) FROM M_CmmKomonsakiInfo AS K WHERE K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID),
            (SELECT CAST(K.ToJigyoNendo AS datetime) FROM M_CmmKomonsakiInfo AS K WHERE K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID),

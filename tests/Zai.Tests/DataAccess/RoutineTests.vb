@@ -93,7 +93,8 @@ Public Class RoutineTests
         Dim result = DirectCast(New ZaiShShohizeiCalcLogicDac().GetShohizeiDenpyoShukei(Context(), 2, 2, errorSerial.ToString()), CZaiTotalShohizeiDenpyoKekkaInfoData)
 
         Dim sales = result.C_ZaiTotalShohizeiDenpyoKekkaInfo.Single(Function(r) r.KazeiKbn = 10)
-        Assert.Equal({990D, 900D, 90D}, {sales.ZeikomiKingaku, sales.ZeinukiKingaku, sales.ZeigakuKingaku})
+        ' Entered with their tax in (InputKbn 0): the amounts with tax only, none under the kept-apart amounts or tax, the net and tax after the move.
+        Assert.Equal({990D, 0D, 0D, 900D, 90D}, {sales.ZeikomiKingaku, sales.ZeinukiKingaku, sales.ZeigakuKingaku, sales.FurikaegozeinukiKingaku, sales.FurikaeshohizeiKingaku})
     End Sub
 
     <Fact>

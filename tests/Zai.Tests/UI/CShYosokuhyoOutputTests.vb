@@ -1,17 +1,15 @@
+Imports System.Data.SqlClient
 Imports System.IO
-Imports System.Reflection
-Imports Jalnorex.Ixvorio.Framework.UI
-Imports Jalnorex.Ixvorio.Zai.Fw.UI
+Imports Jalnorex.Ixvorio.Framework.DataAccess
 
 ''' <summary>
-''' The three-period consumption-tax forecast (072 frmZaiShYosokuhyoOutput, menu mnuShYosokuhyoOutput):
-''' F9 over the whole period writes its workbook (Excel is the screen's only choice) with the settings
-''' sheet naming the client, its fiscal year's start and the months counted.
+''' The three-period consumption-tax forecast (072 frmZaiShYosokuhyoOutput, menu mnuShYosokuhyoOutput) after a sale of
+''' 100,000 with its 10% tax kept apart (4/10, 普通預金 to 売上高, as 02-31 saves it): F9 over the whole period writes its
+''' workbook (Excel is the screen's only choice) with the settings sheet naming the client, its fiscal year's start and the
+''' months counted, and the sale once, without its tax, among the 10% taxable sales of the 当月末実績 sheet.
 ''' </summary>
 <Collection("Database")>
 Public Class CShYosokuhyoOutputTests
-
-    Private ReadOnly ui As MenuJobTests.MenuThread = UiThread.Common
 
     <Fact>
     Public Sub F9WritesTheWorkbookForTheClientsPeriod()
@@ -19,44 +17,44 @@ Public Class CShYosokuhyoOutputTests
         Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
         Directory.CreateDirectory(dir)
         Dim before = Directory.GetFiles(dir)
-        Dim failure As String = ui.Run(Function()
-                                           Dim menu As frmZaiFwMenu = Program.CreateMenu()
-                                           menu.Show()
-                                           Application.DoEvents()
-                                           Try
-                                               menu.ButtonClick(New ZaiFwMenuButton() With {.MenuID = "mnuShYosokuhyoOutput"}, EventArgs.Empty)
-                                               Application.DoEvents()
-                                               Dim frm As Form = Application.OpenForms.Cast(Of Form)().SingleOrDefault(Function(f) f.Name = "frmZaiShYosokuhyoOutput" AndAlso f.Visible)
-                                               If frm Is Nothing Then Return "the menu opened no screen"
-                                               ' April to March, the seeded client's whole period.
-                                               DirectCast(frm.Controls.Find("uclFromOutputMonth", True)(0), ZaiFwTsukiAppointTextEditor).Value = 4
-                                               DirectCast(frm.Controls.Find("uclToOutputMonth", True)(0), ZaiFwTsukiAppointTextEditor).Value = 3
-                                               frm.GetType().GetMethod("frmZaiShYosokuhyoOutput_F9KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, Nothing)
-                                               Application.DoEvents()
-                                               frm.Close()
-                                               Application.DoEvents()
-                                           Finally
-                                               ui.CloseMenu()
-                                               menu.Close()
-                                               If Not menu.IsDisposed Then menu.ReleaseExclusion() : menu.Dispose()
-                                               Application.DoEvents()
-                                           End Try
-                                           Return Nothing
-                                       End Function, TimeSpan.FromSeconds(90))
-        Assert.True(failure Is Nothing, failure)
+        Dim job As New BMenuJob(Function(f) False)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            J02GtOutputJobTests.Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, InputSortNumber, DenpyoNumber, DenpyoDate, " &
+                                          "KariKamokuNaibuID, KariHojoNaibuID, KariHasseigaku, KariSeikyuKbn, KashiKamokuNaibuID, KashiHojoNaibuID, KashiHasseigaku, KashiKariUkeShohizei, " &
+                                          "KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, IsZeigakuDenpyoOmit) " &
+                                          "VALUES ('0001', 1, 99372, 0, '0', 1, 372, @p0, 2, 0, 100000, '2', 5, 0, 100000, 10000, '1', '5', 10, '2', 100000, 1)", New Date(2026, 4, 10))
+            Try
+                job.Run("mnuShYosokuhyoOutput", Sub(screen)
+                                                    ' April to March, the seeded client's whole period.
+                                                    For Each m In {Tuple.Create("uclFromOutputMonth", "4"), Tuple.Create("uclToOutputMonth", "3")}
+                                                        J02SwJobTests.TypeInto(screen.Controls.Find(m.Item1, True).Single().Controls.Find("txtTsukiAppoint", True).Single(), m.Item2)
+                                                    Next
+                                                    BMenuJob.Press(screen, 9)
+                                                End Sub)
+            Finally
+                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99372")
+            End Try
+        End Using
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors) & String.Join(" | ", job.Messages))
         Dim book As String = Directory.GetFiles(dir, "ZaiShYosokuhyoOutputEdit-*.xlsx").Except(before).SingleOrDefault()
-        Assert.True(book IsNot Nothing, "no workbook was written")
+        Assert.True(book IsNot Nothing, "no workbook was written: " & String.Join(" | ", job.Messages))
         Using xls As New ExcelCreator.XlsCreator()
             xls.ReadBook(book)
-            xls.SheetNo = Enumerable.Range(0, xls.SheetCount).First(Function(i)
-                                                                       xls.SheetNo = i
-                                                                       Return xls.SheetName = "各種設定"
-                                                                   End Function)
             ' The template's named cells stand in no part: the stand-in book keeps each name in column A with its cell beside it.
-            Dim named = Function(name As String) xls.Cell("B" & Enumerable.Range(1, 40).First(Function(r) Convert.ToString(xls.Cell("A" & r).Value) = name)).Value
-            Assert.Equal(context.Komonsaki.Name, Convert.ToString(named("KomonsakiName")))
-            Assert.Equal(context.Komonsaki.FromJigyoNendo, DateTime.FromOADate(Convert.ToDouble(named("FromJigyoNendo"))))
-            Assert.Equal(12, Convert.ToInt32(named("Tsukisu")))
+            Dim named = Function(sheet As String, name As String)
+                            xls.SheetNo = Enumerable.Range(0, xls.SheetCount).First(Function(i)
+                                                                                       xls.SheetNo = i
+                                                                                       Return xls.SheetName = sheet
+                                                                                   End Function)
+                            Dim row As Integer = Enumerable.Range(1, 400).FirstOrDefault(Function(r) Convert.ToString(xls.Cell("A" & r).Value) = name)
+                            Return If(row = 0, Nothing, xls.Cell("B" & row).Value)
+                        End Function
+            Assert.Equal(context.Komonsaki.Name, Convert.ToString(named("各種設定", "KomonsakiName")))
+            Assert.Equal(context.Komonsaki.FromJigyoNendo, DateTime.FromOADate(Convert.ToDouble(named("各種設定", "FromJigyoNendo"))))
+            Assert.Equal(12, Convert.ToInt32(named("各種設定", "Tsukisu")))
+            ' The 10% (rate class 5, column E) taxable sales of the six business kinds: the sale once, without its tax.
+            Assert.Equal(100000D, Enumerable.Range(1, 6).Sum(Function(j) Convert.ToDecimal(If(named("当月末実績", "KazeiUriage" & j & "E"), 0))))
         End Using
     End Sub
 
