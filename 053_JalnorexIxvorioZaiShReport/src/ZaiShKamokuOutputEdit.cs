@@ -8,7 +8,7 @@ using Jalnorex.Ixvorio.Zai.Sh.Data;
 namespace Jalnorex.Ixvorio.Zai.Sh.Report
 {
     /// <summary>
-    /// 科目別消費税出力票クラス。画面が ZaiShKamokuOutputResultData を渡す。見出しの各項目は列名の項目へ、明細は1頁 ChohyoMaxRow 行ずつ
+    /// 科目別消費税出力票クラス。画面が ZaiShKamokuOutputResultData を渡す。明細と、各科目の明細に続くその科目の合計行（税率ごと）を1頁 ChohyoMaxRow 行ずつ
     /// 「列名(行)」の項目へ出力する（金額は3桁区切り）。
     /// </summary>
     public class ZaiShKamokuOutputEdit : Fw.Report.ZaiFwEditBase
@@ -35,6 +35,17 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             var data = (ZaiShKamokuOutputResultData)info.Customize;
             DataTable meisai = data.ShKamokuOutputMeisaiDs.C_ZaiKamokuOutputMeisai;
             DataTable header = data.ShKamokuOutputGokeiDs.C_ZaiKamokuOutputGokei;
+            // 明細の行、各科目の明細の後にその科目の合計行（科目・税率ごと）
+            var lines = new System.Collections.Generic.List<DataRow>();
+            for (int i = 0; i < meisai.Rows.Count; i++)
+            {
+                lines.Add(meisai.Rows[i]);
+                object kamoku = meisai.Rows[i]["KamokuCode"];
+                if (i + 1 == meisai.Rows.Count || !kamoku.Equals(meisai.Rows[i + 1]["KamokuCode"]))
+                {
+                    lines.AddRange(header.Select("KamokuCode = " + kamoku));
+                }
+            }
             int rowIndex = 0;
             int pageNo = 0;
             do
@@ -63,20 +74,13 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
                     report.Text("ToYear", ReplaceGannen(data.ToYear));
                     report.Text("ToMonth", data.ToMonth);
                     report.Text("ToDay", data.ToDay);
-                    if (header.Rows.Count != 0)
-                    {
-                        foreach (DataColumn col in header.Columns)
-                        {
-                            report.Text(col.ColumnName, KomokuText(header.Rows[0][col]));
-                        }
-                    }
 
-                    // 明細（1頁 ChohyoMaxRow 行）
-                    for (int lineNo = 1; lineNo <= ChohyoMaxRow && rowIndex < meisai.Rows.Count; lineNo++)
+                    // 明細と合計（1頁 ChohyoMaxRow 行）
+                    for (int lineNo = 1; lineNo <= ChohyoMaxRow && rowIndex < lines.Count; lineNo++)
                     {
-                        foreach (DataColumn col in meisai.Columns)
+                        foreach (DataColumn col in lines[rowIndex].Table.Columns)
                         {
-                            report.Text(col.ColumnName + "(" + lineNo + ")", KomokuText(meisai.Rows[rowIndex][col]));
+                            report.Text(col.ColumnName + "(" + lineNo + ")", KomokuText(lines[rowIndex][col]));
                         }
                         rowIndex++;
                     }
@@ -88,7 +92,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
                         report.FormClose();
                     }
                 }
-            } while (rowIndex < meisai.Rows.Count);
+            } while (rowIndex < lines.Count);
         }
 
         /// <summary>
