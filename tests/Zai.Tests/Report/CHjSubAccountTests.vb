@@ -40,7 +40,7 @@ Public Class CHjSubAccountTests
             row("KariKashiKbn") = k(1)
             row("BSPLKbn") = "0"
             row("TotalHyoKbn") = "0"
-            row("TotalSeifuKbn") = "0"
+            row("TotalSeifuKbn") = "P"
             row("ShukeisakiNaibuID") = 9399
             kamoku.M_ZaiKanjoKamoku.Rows.Add(row)
         Next
@@ -70,6 +70,8 @@ Public Class CHjSubAccountTests
         s("KashiKamokuNaibuID") = Uriage
         s("KashiHojoNaibuID") = 0
         s("Kingaku") = 54321D
+        s("KariHasseigaku") = 54321D
+        s("KashiHasseigaku") = 54321D
         shiwake.M_ZaiShiwakeDenpyo.Rows.Add(s)
         Assert.Equal(2, New ZaiKanjoKamokuDac().InsertInfo(kamoku))
         Try
@@ -128,6 +130,25 @@ Public Class CHjSubAccountTests
                                   Dim text As String = PrintPdf("mnuHjShukeiOutput", "ZaiHjShukeiOutputEdit",
                                                                 Sub(frm) DirectCast(frm.Controls.Find("uclOutputMonth", True).Single(), Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor).Value = 3)
                                   Assert.Contains("補助得意先", text)
+                                  Assert.Contains("54,321", text)
+                              End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' mnuHjNenkanShukeiOutput (04-53, 当期 up to March, the account typed as both ends of the range): PDF, F9; the
+    ''' report carries the voucher's 54,321 on its day, and closing the screen leaves no error.
+    ''' </summary>
+    <Fact>
+    Public Sub NenkanShukeiPrintsTheDaysAmount()
+        WithSubAccountVoucher(Sub(context)
+                                  Dim text As String = PrintPdf("mnuHjNenkanShukeiOutput", "ZaiHjNenkanShukeiOutputEdit",
+                                                                Sub(frm)
+                                                                    DirectCast(frm.Controls.Find("optOutputKbn0", True).Single(), RadioButton).Checked = True
+                                                                    DirectCast(frm.Controls.Find("uclOutputMonth", True).Single(), Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor).Value = 3
+                                                                    For Each name As String In {"uclFromKamokuCode", "uclToKamokuCode"}
+                                                                        DirectCast(frm.Controls.Find(name, True).Single(), Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwKamokuHojoIDTextEditor).KamokuCode = Urikake
+                                                                    Next
+                                                                End Sub)
                                   Assert.Contains("54,321", text)
                               End Sub)
     End Sub
