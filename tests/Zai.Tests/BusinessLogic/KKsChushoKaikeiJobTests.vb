@@ -1,40 +1,30 @@
-Imports Jalnorex.Ixvorio.Framework.Data
-Imports Jalnorex.Ixvorio.Zai.Fw.UI
-Imports Jalnorex.Ixvorio.Zai.Ks.UI.ServiceGateway
+Imports Jalnorex.Ixvorio.Framework.UI
 
 Namespace BusinessLogic
 
     ''' <summary>
-    ''' The small-company accounting checklist (mnuKsChushoKaikeiOutput, 006
-    ''' frmZaiKsChushoKaikeiYoryoCheckListOutput): the data its F9 makes through 074/032 for the form (whose
-    ''' print class stands in no part): the client's fiscal year split into era, year, month and day, the
-    ''' submission date as entered, the office that prepares it and which of the two forms to fill.
+    ''' 09-33 中小会計要領チェックリスト (mnuKsChushoKaikeiOutput, 006 frmZaiKsChushoKaikeiYoryoCheckListOutput): the
+    ''' submission date typed into its date box, PDF, F9: the checklist prints the client's fiscal year, the date and the
+    ''' office that prepares it.
     ''' </summary>
     <Collection("Database")>
     Public Class KKsChushoKaikeiJobTests
 
         <Fact>
-        Public Sub ChecklistCarriesTheFiscalYearTheDateAndTheOffice()
-            Dim context As UserContextData = Nothing
-            UiThread.Run(Sub()
-                             Using menu As frmZaiFwMenu = Program.CreateMenu()
-                                 context = menu.UserContext
-                             End Using
-                         End Sub)
-
-            Dim result = New ZaiKsChushoKaikeiYoryoOutputCreateLogicGW().CreateReportData(context, "令和", 9, 5, 20, True, False)
-
-            Assert.Equal("令和", result.FromJigyoNendoEra)
-            Assert.Equal(8, CInt(result.FromJigyoNendoYear))
-            Assert.Equal(4, CInt(result.FromJigyoNendoMonth))
-            Assert.Equal(9, CInt(result.ToJigyoNendoYear))
-            Assert.Equal(3, CInt(result.ToJigyoNendoMonth))
-            Assert.Equal(31, CInt(result.ToJigyoNendoDay))
-            Assert.Equal("令和", result.TeishutsuEra)
-            Assert.Equal(20, CInt(result.TeishutsuDay))
-            Assert.Equal("テスト会計事務所", result.JimushoName)
-            Assert.True(result.CheckListOutkbn)
-            Assert.False(result.DouishoOutkbn)
+        Public Sub ChecklistPrintsTheFiscalYearTheDateAndTheOffice()
+            Dim job As New BMenuJob(Function(f) False)
+            Dim reports As String() = Printed.Reports("ZaiKsChushoKaikeiOutputEdit",
+                Sub() job.Run("mnuKsChushoKaikeiOutput", Sub(screen)
+                                                             Dim d As JalnorexDateTimeEditor2 = DirectCast(screen.Controls.Find("txtTeishutsuDate", True).Single(), JalnorexDateTimeEditor2)
+                                                             d.cmbEra.Text = "令和" : d.cmbYear.Text = "9" : d.cmbMonth.Text = "5" : d.cmbDay.Text = "20"
+                                                             DirectCast(screen.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                                             BMenuJob.Press(screen, 9)
+                                                         End Sub))
+            Assert.Empty(job.Errors)
+            Dim text As String = Assert.Single(reports)
+            Assert.Contains("令和 9年 5月20日", text)
+            Assert.Contains("令和 8年 4月 1日", text)
+            Assert.Contains("テスト会計事務所", text)
         End Sub
 
     End Class
