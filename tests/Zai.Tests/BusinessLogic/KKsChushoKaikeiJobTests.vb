@@ -4,7 +4,7 @@ Namespace BusinessLogic
 
     ''' <summary>
     ''' 09-33 中小会計要領チェックリスト (mnuKsChushoKaikeiOutput, 006 frmZaiKsChushoKaikeiYoryoCheckListOutput): the
-    ''' submission date typed into its date box, PDF, F9: the checklist prints the client's fiscal year, the date and the
+    ''' submission date typed into its date box, F9 with its one output (Excel): the checklist prints the client's fiscal year, the date and the
     ''' office that prepares it.
     ''' </summary>
     <Collection("Database")>
@@ -17,7 +17,6 @@ Namespace BusinessLogic
                 Sub() job.Run("mnuKsChushoKaikeiOutput", Sub(screen)
                                                              Dim d As JalnorexDateTimeEditor2 = DirectCast(screen.Controls.Find("txtTeishutsuDate", True).Single(), JalnorexDateTimeEditor2)
                                                              d.cmbEra.Text = "令和" : d.cmbYear.Text = "9" : d.cmbMonth.Text = "5" : d.cmbDay.Text = "20"
-                                                             DirectCast(screen.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
                                                              BMenuJob.Press(screen, 9)
                                                          End Sub))
             Assert.Empty(job.Errors)

@@ -94,17 +94,19 @@ Public Class J06KbJobTests
     End Sub
 
     ''' <summary>
-    ''' 06-41 経営分析資料 (its cover, named in the output style) and 06-42 決算書項目内容: April typed, PDF chosen, F9 prints
-    ''' the report the list offers.
+    ''' 06-41 経営分析資料 (its cover, named in the output style, then its survey 営業内容調べ with April's sales, 110 thousand,
+    ''' in its first line) and 06-42 決算書項目内容: April typed, PDF chosen, F9 prints the reports the list offers.
     ''' </summary>
     <Theory>
-    <InlineData("mnuKbKeieiBunsekiOutput", "ZaiKbKeieiBunsekiOutputEdit", "uclFromOutputMonth uclToOutputMonth", "Title: 経営分析資料")>
+    <InlineData("mnuKbKeieiBunsekiOutput", "ZaiKbKeieiBunsekiOutputEdit", "uclFromOutputMonth uclToOutputMonth", "Title: 経営分析資料|Form ZaiKbEigyoNaiyoShirabeOutputEdit|Kingaku(1):                 110")>
     <InlineData("mnuKbKessanKomokuOutput", "ZaiKbKessanKomokuOutputEdit", "uclOutputMonth", "KomonsakiName: サンプル商事株式会社")>
     Public Sub AnalysisReportIsListedAndPrinted(menuID As String, reportClass As String, months As String, printed As String)
         Dim result = J02GtOutputJobTests.Print(menuID, reportClass, months)
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
         Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
-        Assert.Contains(printed, result.Text)
+        For Each part As String In printed.Split("|"c)
+            Assert.Contains(part, result.Text)
+        Next
     End Sub
 
     ''' <summary>
