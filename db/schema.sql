@@ -5038,82 +5038,42 @@ CREATE TABLE [T_ZaiHistoryTemp] (
     CONSTRAINT [PK_T_ZaiHistoryTemp] PRIMARY KEY ([JimushoID], [NaibuID], [DenpyoKanriNumber], [RirekiKanriNumber])
 );
 
--- V_ZaiChohyoOrderEx: typed DataSet VZaiChohyoOrderExData.Designer.vb (view in the original database; a table here)
-CREATE TABLE [V_ZaiChohyoOrderEx] (
-    [JimushoID] nvarchar(20) NULL,
-    [NaibuID] int NULL,
-    [ChohyoNumber] int NULL,
-    [HyoKbn] int NULL,
-    [GyoRenban] int NULL,
-    [UchiwakeNumber] int NULL,
-    [NameKbn] nvarchar(2) NULL,
-    [ShiteiNameH] nvarchar(100) NULL,
-    [ShiteiHyojiNameH] nvarchar(100) NULL,
-    [ShiteiNameP] nvarchar(100) NULL,
-    [ShiteiHyojiNameP] nvarchar(100) NULL,
-    [ShiteiNameM] nvarchar(100) NULL,
-    [ShiteiHyojiNameM] nvarchar(100) NULL,
-    [SeifuKbn] nvarchar(2) NULL,
-    [NameKakkoKbn] nvarchar(2) NULL,
-    [KingakuKakkoKbn] nvarchar(2) NULL,
-    [KasenKbn] nvarchar(2) NULL,
-    [HasseiHyogenKbn] nvarchar(2) NULL,
-    [ZeroOutputKbn] nvarchar(2) NULL,
-    [CodeOutputKbn] nvarchar(2) NULL,
-    [KingakuOutputKbn] bit NULL,
-    [HaichiKbn] nvarchar(2) NULL,
-    [TokushuLineKbn] int NULL,
-    [TitleNumberingKbn] int NULL,
-    [NameOutPutPos] int NULL,
-    [GyoKbn] nvarchar(2) NULL,
-    [InyoKamokuKbn] nvarchar(2) NULL,
-    [InyoKamokuNaibuID] int NULL,
-    [UchiwakeHyodai] nvarchar(100) NULL,
-    [OutputKbn] nvarchar(2) NULL,
-    [KamokuShiyoKbn] nvarchar(2) NULL,
-    [KamokuCode] int NULL,
-    [KamokuCodeChar] nvarchar(100) NULL,
-    [KamokuName] nvarchar(100) NULL,
-    [KamokuHyojiName] nvarchar(100) NULL,
-    [KamokuFurigana] nvarchar(100) NULL,
-    [KamokuKubunHenkoKbn] bit NULL,
-    [KamokuYosoKbn] nvarchar(2) NULL,
-    [KamokuKariKashiKbn] nvarchar(2) NULL,
-    [KamokuBSPLKbn] nvarchar(2) NULL,
-    [KamokuTotalHyoKbn] nvarchar(2) NULL,
-    [KamokuTotalGyoKbn] int NULL,
-    [KamokuTotalLevelKbn] int NULL,
-    [KamokuTotalSeifuKbn] nvarchar(2) NULL,
-    [KamokuShukeisakiNaibuID] int NULL,
-    [KamokuBumonShiyoKbn] bit NULL,
-    [KamokuProjectShiyoKbn] bit NULL,
-    [KamokuKazeiKbn] int NULL,
-    [KamokuZeirituKbn] nvarchar(2) NULL,
-    [KamokuZeiritsuHenkoKbn] nvarchar(2) NULL,
-    [KamokuInputKbn] nvarchar(2) NULL,
-    [KamokuSeikyuKbn] nvarchar(2) NULL,
-    [KamokuGokeiTenkiKbn] bit NULL,
-    [KamokuHojoShiyoKbn] bit NULL,
-    [KamokuSpaceHojoShiyoKbn] bit NULL,
-    [KamokuHojoNameTenkiKbn] bit NULL,
-    [KamokuGuideDispKbn] nvarchar(2) NULL,
-    [KamokuShuyoChangeKbn] bit NULL,
-    [GokeiShiyoKbn] nvarchar(2) NULL,
-    [GokeiCode] int NULL,
-    [GokeiCodeChar] nvarchar(100) NULL,
-    [GokeiName] nvarchar(100) NULL,
-    [GokeiHyojiName] nvarchar(100) NULL,
-    [GokeiYosoKbn] nvarchar(2) NULL,
-    [GokeiKariKashiKbn] nvarchar(2) NULL,
-    [GokeiBSPLKbn] nvarchar(2) NULL,
-    [GokeiHyoKbn] nvarchar(2) NULL,
-    [GokeiGyoKbn] int NULL,
-    [GokeiLevelKbn] int NULL,
-    [GokeiSeifuKbn] nvarchar(2) NULL,
-    [GokeiShukeisakiNaibuID] int NULL,
-    [GokeiBumonShiyoKbn] bit NULL,
-    [GokeiProjectShiyoKbn] bit NULL
-);
+-- V_ZaiChohyoOrderEx: the report lines (typed DataSet VZaiChohyoOrderExData.Designer.vb), a view over the line
+-- (M_ZaiChohyoOrder), its breakdown (M_ZaiGokeiUchiwake), the account or total it quotes (M_ZaiChohyoInyoKamoku) and that
+-- account's (M_ZaiKanjoKamoku) or total's (M_ZaiGokeiKamoku) own columns, joined as 024
+-- ZaiFw2VChohyoOrderExDac.SelectInfoFw2VChohyoOrderExYosanIchiran joins them (InyoKamokuKbn '0' an account, line kind
+-- GyoKbn '0'; '1' a total, GyoKbn '2'): a renamed account prints its new name.
+CREATE VIEW V_ZaiChohyoOrderEx AS
+SELECT m01.JimushoID, m01.NaibuID, m01.ChohyoNumber, m01.HyoKbn, m01.Renban AS GyoRenban, m01.UchiwakeNumber, m01.NameKbn,
+       m01.ShiteiNameH, m01.ShiteiHyojiNameH, m01.ShiteiNameP, m01.ShiteiHyojiNameP, m01.ShiteiNameM, m01.ShiteiHyojiNameM,
+       m01.SeifuKbn, m01.NameKakkoKbn, m01.KingakuKakkoKbn, m01.KasenKbn, m01.HasseiHyogenKbn, m01.ZeroOutputKbn,
+       m01.CodeOutputKbn, m01.KingakuOutputKbn, m01.HaichiKbn, m01.TokushuLineKbn, m01.TitleNumberingKbn, m01.NameOutPutPos,
+       CAST(CASE m02.InyoKamokuKbn WHEN '0' THEN '0' WHEN '1' THEN '2' END AS nvarchar(2)) AS GyoKbn, m02.InyoKamokuKbn, m02.InyoKamokuNaibuID,
+       m03.UchiwakeHyodai, m03.OutputKbn,
+       m04.ShiyoKbn AS KamokuShiyoKbn, m04.KamokuCode, m04.KamokuCodeChar, m04.KamokuName, m04.HyojiName AS KamokuHyojiName,
+       m04.Furigana AS KamokuFurigana, m04.KubunHenkoKbn AS KamokuKubunHenkoKbn, m04.YosoKbn AS KamokuYosoKbn,
+       m04.KariKashiKbn AS KamokuKariKashiKbn, m04.BSPLKbn AS KamokuBSPLKbn, m04.TotalHyoKbn AS KamokuTotalHyoKbn,
+       m04.TotalGyoKbn AS KamokuTotalGyoKbn, m04.TotalLevelKbn AS KamokuTotalLevelKbn, m04.TotalSeifuKbn AS KamokuTotalSeifuKbn,
+       m04.ShukeisakiNaibuID AS KamokuShukeisakiNaibuID, m04.BumonShiyoKbn AS KamokuBumonShiyoKbn,
+       m04.ProjectShiyoKbn AS KamokuProjectShiyoKbn, m04.KazeiKbn AS KamokuKazeiKbn, m04.ZeirituKbn AS KamokuZeirituKbn,
+       m04.ZeiritsuHenkoKbn AS KamokuZeiritsuHenkoKbn, m04.InputKbn AS KamokuInputKbn, m04.SeikyuKbn AS KamokuSeikyuKbn,
+       m04.GokeiTenkiKbn AS KamokuGokeiTenkiKbn, m04.HojoShiyoKbn AS KamokuHojoShiyoKbn,
+       m04.SpaceHojoShiyoKbn AS KamokuSpaceHojoShiyoKbn, m04.HojoNameTenkiKbn AS KamokuHojoNameTenkiKbn,
+       m04.GuideDispKbn AS KamokuGuideDispKbn, m04.ShuyoChangeKbn AS KamokuShuyoChangeKbn,
+       m05.ShiyoKbn AS GokeiShiyoKbn, m05.GokeiCode, m05.GokeiCodeChar, m05.GokeiName, m05.HyojiName AS GokeiHyojiName,
+       m05.YosoKbn AS GokeiYosoKbn, m05.KariKashiKbn AS GokeiKariKashiKbn, m05.BSPLKbn AS GokeiBSPLKbn, m05.HyoKbn AS GokeiHyoKbn,
+       m05.GyoKbn AS GokeiGyoKbn, m05.LevelKbn AS GokeiLevelKbn, m05.SeifuKbn AS GokeiSeifuKbn,
+       m05.ShukeisakiNaibuID AS GokeiShukeisakiNaibuID, m05.BumonShiyoKbn AS GokeiBumonShiyoKbn,
+       m05.ProjectShiyoKbn AS GokeiProjectShiyoKbn
+  FROM M_ZaiChohyoOrder AS m01
+  LEFT OUTER JOIN M_ZaiGokeiUchiwake AS m03 ON m01.JimushoID = m03.JimushoID AND m01.NaibuID = m03.NaibuID
+                                          AND m01.ChohyoNumber = m03.ChohyoNumber AND m01.UchiwakeNumber = m03.UchiwakeNumber
+  INNER JOIN M_ZaiChohyoInyoKamoku AS m02 ON m01.JimushoID = m02.JimushoID AND m01.NaibuID = m02.NaibuID
+                                         AND m01.ChohyoNumber = m02.ChohyoNumber AND m01.HyoKbn = m02.HyoKbn AND m01.Renban = m02.GyoRenban
+  LEFT OUTER JOIN M_ZaiKanjoKamoku AS m04 ON m02.JimushoID = m04.JimushoID AND m02.NaibuID = m04.NaibuID
+                                        AND m02.InyoKamokuNaibuID = m04.KamokuNaibuID AND m02.InyoKamokuKbn = '0'
+  LEFT OUTER JOIN M_ZaiGokeiKamoku AS m05 ON m02.JimushoID = m05.JimushoID AND m02.NaibuID = m05.NaibuID
+                                        AND m02.InyoKamokuNaibuID = m05.GokeiNaibuID AND m02.InyoKamokuKbn = '1';
 
 -- V_ZaiChohyoOrderGenponEx: columns from the SQL of VZaiChohyoOrderGenponExDac.vb (view in the original database; a table here)
 CREATE TABLE [V_ZaiChohyoOrderGenponEx] (

@@ -19,23 +19,13 @@ Namespace BusinessLogic
             context.Komonsaki.ToJigyoNendo = #3/31/2027#
             context.Komonsaki.ShimebiMonth = 3
             context.Komonsaki.ShimebiDay = 31
-            Dim logic As New ZaiKsYosoShikibetsuBusinessLogic(context)
-            ' The seed holds the assets total (element 71) but no liabilities-and-net-assets total; that one is given here.
-            Dim master = logic.YosoSikibetsuDs.M_ZaiYosoShikibetsu
-            For Each pair As String() In New String()() {New String() {"Fusaijunsisan", "T6"}}
-                Dim row As DataRow = master.NewRow()
-                row("JimushoID") = "0001"
-                row("YosoShikibetsuID") = pair(0)
-                row("KamokuKbn") = ZaiKsYosoShikibetsuBusinessLogic.Goukei
-                row("YosoKbn") = pair(1)
-                master.Rows.Add(row)
-            Next
-            Return logic
+            ' The seed holds the assets total (element 71) and the liabilities-and-net-assets total (element 77).
+            Return New ZaiKsYosoShikibetsuBusinessLogic(context)
         End Function
 
         Private Shared Function Totals(ByVal shisan As Decimal, ByVal fusaiJunshisan As Decimal) As CZaiKessanshoZandakaData
             Dim ds As New CZaiKessanshoZandakaData()
-            For Each pair As Object() In New Object()() {New Object() {"71", shisan}, New Object() {"T6", fusaiJunshisan}}
+            For Each pair As Object() In New Object()() {New Object() {"71", shisan}, New Object() {"77", fusaiJunshisan}}
                 Dim row As DataRow = ds.C_ZaiKessanshoZandaka.NewRow()
                 row("JimushoID") = "0001"
                 row("NaibuID") = 1

@@ -7,7 +7,7 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' ZaiBmYosanKanriOutputEditControl). April of the current year printed (PDF) shows the test's department with its
 ''' April voucher (支払手数料 to 現金). The test writes what the user sets up first: the department, and a line of the
 ''' income statement (report 1, section 3) holding 支払手数料, as the report order (M_ZaiChohyoOrder with its account,
-''' M_ZaiChohyoInyoKamoku) and its view V_ZaiChohyoOrderEx (a table in this database) hold it; all is removed at the end.
+''' M_ZaiChohyoInyoKamoku, which the view V_ZaiChohyoOrderEx joins) holds it; all is removed at the end.
 ''' </summary>
 <Collection("Database")>
 Public Class BBmRengetsuYosanKanriJobTests
@@ -30,10 +30,6 @@ Public Class BBmRengetsuYosanKanriJobTests
                             SerialNumber, New Date(2026, 4, 20), BumonNaibuID)
                     Db.Exec("INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, ZeroOutputKbn, KingakuOutputKbn) VALUES ('0001', 1, 1, 3, @p0, '0', 'P', '0', '0', '0', '0', 1)", Renban)
                     Db.Exec("INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, InyoKamokuKbn, InyoKamokuNaibuID) VALUES ('0001', 1, 1, 3, @p0, '0', 7)", Renban)
-                    Db.Exec("INSERT INTO V_ZaiChohyoOrderEx (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, ZeroOutputKbn, GyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KingakuOutputKbn, " &
-                            "KamokuShiyoKbn, KamokuCode, KamokuCodeChar, KamokuName, KamokuHyojiName, KamokuYosoKbn, KamokuKariKashiKbn, KamokuBSPLKbn) " &
-                            "SELECT JimushoID, NaibuID, 1, 3, @p0, '0', 'P', '0', '0', '0', '0', '0', '0', KamokuNaibuID, 1, ShiyoKbn, KamokuCode, KamokuCodeChar, KamokuName, HyojiName, YosoKbn, KariKashiKbn, BSPLKbn " &
-                            "FROM M_ZaiKanjoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 7", Renban)
                     reports = Printed.Reports(report, Sub() job.Run(menuID, Sub(screen)
                                                                                DirectCast(screen.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
                                                                                DirectCast(screen.Controls.Find("uclToOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
@@ -41,7 +37,7 @@ Public Class BBmRengetsuYosanKanriJobTests
                                                                                BMenuJob.Press(screen, 9)
                                                                            End Sub))
                 Finally
-                    For Each table As String In {"M_ZaiChohyoOrder WHERE Renban", "M_ZaiChohyoInyoKamoku WHERE GyoRenban", "V_ZaiChohyoOrderEx WHERE GyoRenban"}
+                    For Each table As String In {"M_ZaiChohyoOrder WHERE Renban", "M_ZaiChohyoInyoKamoku WHERE GyoRenban"}
                         Db.Exec("DELETE FROM " & table & " = @p0 AND JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 1", Renban)
                     Next
                     Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber)

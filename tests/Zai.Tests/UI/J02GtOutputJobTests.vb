@@ -1,5 +1,6 @@
 Imports System.Data.SqlClient
 Imports System.IO
+Imports System.Text.RegularExpressions
 Imports Jalnorex.Ixvorio.Framework.DataAccess
 Imports Jalnorex.Ixvorio.Zai.Fw.UI
 
@@ -74,6 +75,9 @@ Public Class J02GtOutputJobTests
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
         Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
         Assert.Contains("110,000", result.Text)
+        ' The assets total line (普通預金 totals into 資産): its balance, and 普通預金's share of it.
+        Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: 資産\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 110,000"), result.Text)
+        Assert.Contains("Koseihi: 100.0", result.Text)
     End Sub
 
     <Fact>

@@ -87,10 +87,10 @@ Public Class KKsHikakuOutputJobTests
                 For Each name As String In styles
                     Exec(con, "UPDATE M_ZaiOutputStyle SET " & name & " = @p0 WHERE JimushoID = '0001' AND NaibuID = 1", "0")
                 Next
-                Dim order As String = "INSERT INTO V_ZaiChohyoOrderEx (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, ZeroOutputKbn, GyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuShiyoKbn, KamokuCodeChar, GokeiShiyoKbn, GokeiHyojiName) " &
-                                      "VALUES ('0001', 1, 1, @p0, @p1, '0', 'P', '0', '0', '0', '0', @p2, @p8, @p3, @p4, @p5, @p6, @p7)"
-                Exec(con, order, 1, Renban, "0", 2, "1", "131", DBNull.Value, DBNull.Value, "0")
-                Exec(con, order, 3, Renban, "0", 6, "1", "611", DBNull.Value, DBNull.Value, "0")
+                For Each line As Integer() In {New Integer() {1, 2}, New Integer() {3, 6}}
+                    Exec(con, "INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, ZeroOutputKbn) VALUES ('0001', 1, 1, @p0, @p1, '0', 'P', '0', '0', '0', '0')", line(0), Renban)
+                    Exec(con, "INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, InyoKamokuKbn, InyoKamokuNaibuID) VALUES ('0001', 1, 1, @p0, @p1, '0', @p2)", line(0), Renban, line(1))
+                Next
                 For kiKbn As Integer = 1 To 5
                     Using cmd As New SqlCommand("SELECT KishuZandaka FROM M_ZaiKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 2 AND KiKbn = @p0", con)
                         cmd.Parameters.AddWithValue("@p0", kiKbn.ToString())
@@ -142,7 +142,8 @@ Public Class KKsHikakuOutputJobTests
                 For Each name As String In styles
                     Exec(con, "UPDATE M_ZaiOutputStyle SET " & name & " = @p0 WHERE JimushoID = '0001' AND NaibuID = 1", kept(name))
                 Next
-                Exec(con, "DELETE FROM V_ZaiChohyoOrderEx WHERE JimushoID = '0001' AND NaibuID = 1 AND GyoRenban >= @p0", Renban)
+                Exec(con, "DELETE FROM M_ZaiChohyoOrder WHERE JimushoID = '0001' AND NaibuID = 1 AND Renban >= @p0", Renban)
+                Exec(con, "DELETE FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND GyoRenban >= @p0", Renban)
                 For kiKbn As Integer = 1 To 5
                     If openings.ContainsKey(kiKbn) Then
                         Exec(con, "UPDATE M_ZaiKamokuZandaka SET KishuZandaka = @p1 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 2 AND KiKbn = @p0", kiKbn.ToString(), openings(kiKbn))

@@ -86,8 +86,8 @@ Public Class KcBasicCheckJobTests
     End Sub
 
     ''' <summary>
-    ''' Runs the body with the report order rows (the order table's view, and the order and account tables the monthly
-    ''' balance sheet reads), the budget table's income-statement lines chosen in the output style, and the two sales
+    ''' Runs the body with the report order rows (the order and account tables the report order view and the monthly
+    ''' balance sheet read), the budget table's income-statement lines chosen in the output style, and the two sales
     ''' written; takes them out again.
     ''' </summary>
     Friend Shared Sub WithSales(ByVal body As Action)
@@ -95,8 +95,6 @@ Public Class KcBasicCheckJobTests
             con.Open()
             Try
                 For Each line As Object() In {New Object() {1, 3, "135", "売掛金"}, New Object() {3, 5, "511", "売上高"}}
-                    Exec(con, "INSERT INTO V_ZaiChohyoOrderEx (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, GyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuShiyoKbn, KamokuCodeChar, KamokuHyojiName) " &
-                              "VALUES ('0001', 1, 1, @p0, @p1, '0', 'P', '0', '0', '0', '1', '0', '0', '0', @p2, '1', @p3, @p4)", line(0), Renban + CInt(line(1)), line(1), line(2), line(3))
                     Exec(con, "INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn) VALUES ('0001', 1, 1, @p0, @p1, '0', 'P', '0', '0', '0', '1', '0')", line(0), Renban + CInt(line(1)))
                     Exec(con, "INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, InyoKamokuKbn, InyoKamokuNaibuID) VALUES ('0001', 1, 1, @p0, @p1, '0', @p2)", line(0), Renban + CInt(line(1)), line(1))
                 Next
@@ -104,7 +102,6 @@ Public Class KcBasicCheckJobTests
                 Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 8800981, 0, '0', @p0, 3, 50000, 5, 50000, 50000)", New Date(2025, 9, 10))
                 ClientSettings.Run({New Object() {"M_ZaiOutputStyle", "YosanKanriHyoSonnekiOutput", True}}, body)
             Finally
-                Exec(con, "DELETE FROM V_ZaiChohyoOrderEx WHERE JimushoID = '0001' AND NaibuID = 1 AND GyoRenban BETWEEN @p0 AND @p1", Renban, Renban + 9)
                 Exec(con, "DELETE FROM M_ZaiChohyoOrder WHERE JimushoID = '0001' AND NaibuID = 1 AND Renban BETWEEN @p0 AND @p1", Renban, Renban + 9)
                 Exec(con, "DELETE FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND GyoRenban BETWEEN @p0 AND @p1", Renban, Renban + 9)
                 Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (8800980, 8800981)")

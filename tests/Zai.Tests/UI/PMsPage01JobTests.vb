@@ -14,7 +14,7 @@ Public Class PMsPage01JobTests
     ''' <summary>
     ''' 01-32: the account list shows its columns; the code typed into the head-search box moves to its row; a name typed
     ''' over it is saved by 確認 and shown again when the screen is reopened from the menu; F9's print screen prints the
-    ''' account list (PDF).
+    ''' account list (PDF) with the new name.
     ''' </summary>
     <Fact>
     Public Sub AccountRenamedIsSavedAndTheListPrinted()
@@ -57,6 +57,7 @@ Public Class PMsPage01JobTests
         Dim text As String = Assert.Single(reports)
         Assert.Contains("勘　定　科　目　一　覧　表", text)
         Assert.Contains("売上高", text)
+        Assert.Contains("普通預金Ａ", text)
     End Sub
 
     ''' <summary>01-34: a summary typed for an account on the association page, then 次へ: the next page opens and the summary is stored.</summary>
