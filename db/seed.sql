@@ -1440,3 +1440,7 @@ SELECT JimushoID, NaibuID, 1, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn,
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT JimushoID, NaibuID, 1, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime
   FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 5 AND HyoKbn <> 3;
+-- The sign each account and total account carries into its total (TotalSeifuKbn / SeifuKbn): the code reads 'P' (plus) or
+-- 'M' (minus), as the detailed-output settings write it (019 frmZaiSpShosaiSettei.3.vb:186); the seeded ones all add.
+UPDATE M_ZaiKanjoKamoku SET TotalSeifuKbn = N'P' WHERE JimushoID = N'0001' AND NaibuID = 1;
+UPDATE M_ZaiGokeiKamoku SET SeifuKbn = N'P' WHERE JimushoID = N'0001' AND NaibuID = 1;
