@@ -46,7 +46,7 @@ Public Class BSpKaikeiDataJobTests
         Assert.Empty(job.Errors)
         Assert.NotNull(written)
         Assert.Equal("""サンプル商事株式会社""", written(0))
-        Assert.Contains("""現金"",111,"""",0,""0"",""B"",4321,0,4321,4321,0,0,4321,4321", written)
+        Assert.Contains("""現金"",111,"""",0,""P"",""B"",4321,0,4321,4321,0,0,4321,4321", written)
     End Sub
 
     <Fact>
