@@ -302,10 +302,11 @@ INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, 
 -- shows its report choices by that value and refuses any other
 INSERT INTO M_ZaiOutputStyle (JimushoID, NaibuID, ShKeisanUchiZeigaiPLKamokuOutputKbn, ShisanhyoPaperKbn, ShisanhyoGyokanKbn, YosanKanriHyoPaperKbn, KessanYoshiShuruiKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 0, N'1', N'0', N'0', N'0', N'zai01', N'2026-04-01');
 -- the comparison statements' styles at their style screens' first choices (058 frmZaiFw2GokiTaihi*YoshikiSettei,
--- frmZaiFw2SankiHikakuSonnekiYoshikiSettei, frmZaiFw2BumonSankiHikakuSonnekiSettei): closing entries included, yen, occurrence
--- amounts, earlier periods at their year-end ('0', 032/087 read month 13), trend base the period before, ratio on net sales;
--- NULL left them no month, so 032 read a column 'HasseiGaku0' / 'Zandaka0' and the style screens refused to show
-UPDATE M_ZaiOutputStyle SET GokiBSZennnenOutput = N'0', GokiBSSuseiKijunNen = N'0', GokiBSKessanShiwakeKbn = 1, GokiBSTanniKbn = N'0', GokiPLZennnenOutput = N'0', GokiPLSuseiKijunNen = N'0', GokiPLKessanShiwakeKbn = 1, GokiPLTanniKbn = N'0', SankiPLZennnenOutput = N'0', SankiPLHasseiKbn = N'0', SankiPLSeizoGenkaKoseihiBunbo = N'0', SankiPLKessanShiwakeKbn = 1, SankiPLTanniKbn = N'0', BumonSankiHikakuSonnekiZenkiOutput = N'0', BumonSankiHikakuSonnekiSeizoGenkaKoseihiBunbo = N'0' WHERE JimushoID = N'0001' AND NaibuID = 1;
+-- frmZaiFw2SankiHikakuSonnekiYoshikiSettei, frmZaiFw2BumonSankiHikakuSonnekiSettei, frmZaiFw2BumonNikiHikakuSonnekiSettei): closing
+-- entries included, yen, occurrence amounts, earlier periods at their year-end ('0', 032/087 read month 13), trend base the period
+-- before, ratio on net sales; NULL left them no month, so 032 read a column 'HasseiGaku0' / 'Zandaka0', the style screens refused
+-- to show, and the department two-period statement printed its prior cumulative column empty
+UPDATE M_ZaiOutputStyle SET BumonNikiHikakuSonnekiZenkiOutput = N'0', BumonNikiHikakuSonnekiSeizoGenkaKoseihiBunbo = N'0', GokiBSZennnenOutput = N'0', GokiBSSuseiKijunNen = N'0', GokiBSKessanShiwakeKbn = 1, GokiBSTanniKbn = N'0', GokiPLZennnenOutput = N'0', GokiPLSuseiKijunNen = N'0', GokiPLKessanShiwakeKbn = 1, GokiPLTanniKbn = N'0', SankiPLZennnenOutput = N'0', SankiPLHasseiKbn = N'0', SankiPLSeizoGenkaKoseihiBunbo = N'0', SankiPLKessanShiwakeKbn = 1, SankiPLTanniKbn = N'0', BumonSankiHikakuSonnekiZenkiOutput = N'0', BumonSankiHikakuSonnekiSeizoGenkaKoseihiBunbo = N'0' WHERE JimushoID = N'0001' AND NaibuID = 1;
 -- the management analysis (06-41 frmZaiKbKeieiBunsekiOutput lists only the reports its output style ticks, 058
 -- frmZaiFw2KeieiBunsekiOutputList): its cover (named, with the list of reports) and the business survey, closing entries included
 UPDATE M_ZaiOutputStyle SET KbHyoshiOutputKbn = 1, KbHyoshiName = N'経営分析資料', KbHyoshiIchiranOutput = 1, KbEigyoShirabeOutputKbn = 1, KbEigyoShirabeKessanShiwakeKbn = 1 WHERE JimushoID = N'0001' AND NaibuID = 1;
