@@ -415,7 +415,7 @@ Public Class frmZaiKbMapKeiei3DataChushutsu
     ''' <remarks></remarks>
     Private Sub txtExportData_TextChanging(ByVal sender As System.Object, ByVal e As GrapeCity.Win.Input.TextChangingEventArgs) Handles txtExportData.TextChanging
         ' ファイル名に使えない文字の入力をキャンセル
-        If e.Result.IndexOf("/") <> -1 Or
+        If (e.Result.IndexOf("/") <> -1 AndAlso Path.DirectorySeparatorChar <> "/"c) Or
            e.Result.IndexOf("*") <> -1 Or
            e.Result.IndexOf("?") <> -1 Or
            e.Result.IndexOf(Chr(34)) <> -1 Or
@@ -423,7 +423,8 @@ Public Class frmZaiKbMapKeiei3DataChushutsu
            e.Result.IndexOf(">") <> -1 Or
            e.Result.IndexOf("|") <> -1 Then
             ' Cancels the whole edit if the resulting text contains a forbidden character.
-            ' Backslash and colon are allowed because a full path needs them.
+            ' Backslash and colon are allowed because a full path needs them, and so is "/"
+            ' where it is the platform's directory separator.
             e.Cancel = True
         End If
     End Sub

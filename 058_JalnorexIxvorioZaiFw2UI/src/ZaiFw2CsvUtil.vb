@@ -19,9 +19,9 @@ Public Class ZaiFw2CsvUtil
     Public Shared Function IsValidFilePath(ByVal filePath As String) As Boolean
         ' A forward slash, asterisk or question mark is rejected on top of the platform's
         ' invalid path characters. Backslash and colon stay allowed, so a full path with drive
-        ' and folders can pass.
+        ' and folders can pass, and so does "/" where it is the platform's directory separator.
         Const INVALID_FILE_PATH_DEF As String = "/*?"
-        Dim invalidChars As Char() = INVALID_FILE_PATH_DEF.ToArray()
+        Dim invalidChars As Char() = INVALID_FILE_PATH_DEF.Where(Function(c) c <> System.IO.Path.DirectorySeparatorChar).ToArray()
         Dim invalidPathChars As Char() = System.IO.Path.InvalidPathChars
 
         ' An empty string contains no rejected character and so returns True.
