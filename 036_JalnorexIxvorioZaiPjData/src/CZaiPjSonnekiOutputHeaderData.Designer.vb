@@ -588,6 +588,10 @@ Partial Public Class CZaiPjSonnekiOutputHeaderData
             MyBase.Columns.Add(Me.columnRenban)
             Me.columnPjCode5 = New Global.System.Data.DataColumn("PjCode5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPjCode5)
+            ' The projects' columns 1-3, which 086 ZaiPjSonnekiOutputCreateLogic fills by name (PjCode{n}, PjName{n}).
+            For Each name As String In {"PjCode1", "PjName1", "PjCode2", "PjName2", "PjCode3", "PjName3"}
+                MyBase.Columns.Add(New Global.System.Data.DataColumn(name, GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            Next
             Me.columnPjName5 = New Global.System.Data.DataColumn("PjName5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPjName5)
             Me.columnPjCode4 = New Global.System.Data.DataColumn("PjCode4", GetType(String), Nothing, Global.System.Data.MappingType.Element)

@@ -7,8 +7,8 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' needs a project, the test writes what its user sets up first: the project B62 (a project department, KyotsuhiBumon
 ''' 5, with its dates), 仕入高 (611) made a project account of the cost element 材料費 (an element Zairyohi of its own,
 ''' M_ZaiYosoShikibetsu, on a total account 材料費 that 611 totals into: the seed names no cost elements) and, where
-''' figures are read, the project's budget of 50,000 on 611 and its April purchase of 8,800; all of it, and what the
-''' jobs store, is removed at the end.
+''' figures are read, the project's budget of 50,000 on 611 and its April purchase of 8,800; for the profit-and-loss and
+''' allocation sheets, the line of 611 in their report (WithReportLine); all of it, and what the jobs store, is removed at the end.
 ''' </summary>
 <Collection("Database")>
 Public Class BPjJobTests
@@ -16,6 +16,7 @@ Public Class BPjJobTests
     Private Const BumonNaibuID As Integer = 99621
     Private Const SerialNumber As Integer = 99621
     Private Const GokeiNaibuID As Integer = 99621
+    Private Const ReportLine As Integer = 611
 
     <Fact>
     Public Sub InputStoresTheNewProjectWithItsDates()
@@ -113,6 +114,23 @@ Public Class BPjJobTests
         Dim text As String = Assert.Single(reports)
         Assert.Matches(New System.Text.RegularExpressions.Regex(line, System.Text.RegularExpressions.RegexOptions.Multiline), text)
         Assert.Matches(also, text)
+    End Sub
+
+    ''' <summary>The project profit-and-loss sheet (frmZaiPjSonnekiOutput), April printed after the cost calculation: its user's
+    ''' report line (611) shows the project's April purchase in the project's column.</summary>
+    <Fact>
+    Public Sub SonnekiOutputPrintsTheProjectsPurchaseOnItsLine()
+        Dim job As New BMenuJob(Function(f) False)
+        Dim reports As String() = Nothing
+        WithProject(True, Sub() WithReportLine(Sub() reports = Printed.Reports("ZaiPjSonnekiOutputEditControl", Sub()
+                                                                                                                  job.Run("mnuPjKeisan", Sub(screen) BMenuJob.Press(screen, 10), behindCheck:=True)
+                                                                                                                  job.Run("mnuPjSonnekiOutput", Sub(screen) PrintApril(screen), behindCheck:=True)
+                                                                                                              End Sub)))
+        Assert.Empty(job.Errors)
+        Dim text As String = Assert.Single(reports)
+        Assert.Matches(" KamokuName: 仕入高", text)
+        Assert.Matches(" PjCode1: B62", text)
+        Assert.Matches(New System.Text.RegularExpressions.Regex(" HasseiKin1: 8,800\r?$", System.Text.RegularExpressions.RegexOptions.Multiline), text)
     End Sub
 
     ''' <summary>Rule of the project registration (frmZaiPjInput): an end date before the start is refused on the end date, and nothing is stored.</summary>
@@ -263,6 +281,19 @@ Public Class BPjJobTests
             Db.Exec("UPDATE M_ZaiKanjoKamoku SET ProjectShiyoKbn = 0, YosoKbn = @p0, ShukeisakiNaibuID = @p1 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 6", yoso, shukeisaki)
             Db.Exec("DELETE FROM M_ZaiGokeiKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND GokeiNaibuID = @p0", GokeiNaibuID)
             Db.Exec("DELETE FROM M_ZaiYosoShikibetsu WHERE JimushoID = '0001' AND NaibuID = 1 AND YosoShikibetsuID = 'Zairyohi' AND YosoKbn = 'Z9'")
+        End Try
+    End Sub
+
+    ''' <summary>Writes the line its user sets up in the project statements' cost table (report 1, table 5, which both the
+    ''' profit-and-loss and the allocation sheet print): a line of the account 611, runs the body, removes it.</summary>
+    Private Shared Sub WithReportLine(body As Action)
+        Try
+            Db.Exec("INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID) VALUES ('0001', 1, 1, 5, @p0, 0, '0', 'P', '0', '0', '0', '0', '0', '0', 1, '0', 0, 0, 0, 1)", ReportLine)
+            Db.Exec("INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID) VALUES ('0001', 1, 1, 5, @p0, '1', '0', 6, 611, '611', 1)", ReportLine)
+            body()
+        Finally
+            Db.Exec("DELETE FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 1 AND HyoKbn = 5 AND GyoRenban = @p0", ReportLine)
+            Db.Exec("DELETE FROM M_ZaiChohyoOrder WHERE JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 1 AND HyoKbn = 5 AND Renban = @p0", ReportLine)
         End Try
     End Sub
 
