@@ -2125,11 +2125,13 @@ GO
 -- UF_ZaiPjGetGokeiHaifugakuInfo: the indirect costs allocated to the projects in the year KiKbn, in the columns of
 -- C_ZaiProjectGokeiHaifuHassei: one row per indirect-cost department (M_CmmZaiKomonsakiBumonInfo.KyotsuhiBumon 6, its code
 -- within @FromKansetsuhiCode-@ToKansetsuhiCode, '' leaving a side open), project with allocation rates from it
--- (M_ZaiProjectHaifuRitsu of the year) and account used for projects (M_ZaiKanjoKamoku.ProjectShiyoKbn 1, KamokuKbn '0'),
+-- (M_ZaiProjectHaifuRitsu of the year), and for the indirect-cost department itself (BumonNaibuID 0, its code and name:
+-- the whole cost it hands out, the first column of 086 ZaiPjHaifugakuOutputCreateLogic), and account used for projects
+-- (M_ZaiKanjoKamoku.ProjectShiyoKbn 1, KamokuKbn '0'),
 -- and, when @GokeiKamokuKbn is 1, per total account used for projects (KamokuKbn '1', summing the accounts that total into
 -- it as UF_ZaiPjGetGokeiZandakaInfo does). HaifuHasseiGaku of a month is the change of the account in the indirect-cost
 -- department that month (UF_ZaiFwGetShiwakeTsukiMeisai: debit - credit for a debit account, credit - debit for a credit
--- account) x the month's rate / 100, rounded: HaifuRitsu with the settlement vouchers when @KessanShiwake is 1, else
+-- account) x the month's rate (a fraction, 0.25 a quarter: the output's header shows it x 100), rounded: HaifuRitsu with the settlement vouchers when @KessanShiwake is 1, else
 -- HaifuRitsuKessanNashi without them; HaifuRuikeiGaku sums them from month 1, HaifuKishuZandaka is 0.
 CREATE FUNCTION UF_ZaiPjGetGokeiHaifugakuInfo (@JimushoID nvarchar(20), @NaibuID int, @KiKbn int, @GokeiKamokuKbn bit,
     @KessanShiwake bit, @FromKansetsuhiCode nvarchar(20), @ToKansetsuhiCode nvarchar(20))
@@ -2154,6 +2156,13 @@ RETURN (
           JOIN M_CmmZaiKomonsakiBumonInfo AS PB ON PB.JimushoID = R.JimushoID AND PB.NaibuID = R.NaibuID AND PB.BumonNaibuID = R.BumonNaibuID
          WHERE R.JimushoID = @JimushoID AND R.NaibuID = @NaibuID AND R.KiKbn = CAST(@KiKbn AS int)
            AND (@FromKansetsuhiCode = '' OR @FromKansetsuhiCode <= KB.BumonCode) AND (@ToKansetsuhiCode = '' OR KB.BumonCode <= @ToKansetsuhiCode)
+        UNION
+        SELECT DISTINCT KB.BumonNaibuID, KB.BumonCode, KB.BumonName, 0, KB.BumonCode, KB.BumonName
+          FROM M_ZaiProjectHaifuRitsu AS R
+          JOIN M_CmmZaiKomonsakiBumonInfo AS KB ON KB.JimushoID = R.JimushoID AND KB.NaibuID = R.NaibuID
+                                               AND KB.BumonNaibuID = R.KansetsuhiNaibuID AND KB.KyotsuhiBumon = 6
+         WHERE R.JimushoID = @JimushoID AND R.NaibuID = @NaibuID AND R.KiKbn = CAST(@KiKbn AS int)
+           AND (@FromKansetsuhiCode = '' OR @FromKansetsuhiCode <= KB.BumonCode) AND (@ToKansetsuhiCode = '' OR KB.BumonCode <= @ToKansetsuhiCode)
     ),
     Cost (KansetsuhiNaibuID, KamokuNaibuID, Tsukisu, Net) AS (
         SELECT L.BumonNaibuID, L.KamokuNaibuID, L.Tsukisu, SUM(CASE WHEN K.KariKashiKbn = '1' THEN L.Kashi - L.Kari ELSE L.Kari - L.Kashi END)
@@ -2164,19 +2173,19 @@ RETURN (
     ),
     Kamoku (KansetsuhiNaibuID, BumonNaibuID, KamokuNaibuID, ShukeisakiNaibuID, H1, H2, H3, H4, H5, H6, H7, H8, H9, H10, H11, H12, H13) AS (
         SELECT P.KansetsuhiNaibuID, P.BumonNaibuID, K.KamokuNaibuID, K.ShukeisakiNaibuID,
-                   ISNULL(SUM(CASE WHEN C.Tsukisu = 1 THEN ROUND(C.Net * CASE WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END / 100, 0) END), 0) AS H1,
-                   ISNULL(SUM(CASE WHEN C.Tsukisu = 2 THEN ROUND(C.Net * CASE WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END / 100, 0) END), 0) AS H2,
-                   ISNULL(SUM(CASE WHEN C.Tsukisu = 3 THEN ROUND(C.Net * CASE WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END / 100, 0) END), 0) AS H3,
-                   ISNULL(SUM(CASE WHEN C.Tsukisu = 4 THEN ROUND(C.Net * CASE WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END / 100, 0) END), 0) AS H4,
-                   ISNULL(SUM(CASE WHEN C.Tsukisu = 5 THEN ROUND(C.Net * CASE WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END / 100, 0) END), 0) AS H5,
-                   ISNULL(SUM(CASE WHEN C.Tsukisu = 6 THEN ROUND(C.Net * CASE WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END / 100, 0) END), 0) AS H6,
-                   ISNULL(SUM(CASE WHEN C.Tsukisu = 7 THEN ROUND(C.Net * CASE WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END / 100, 0) END), 0) AS H7,
-                   ISNULL(SUM(CASE WHEN C.Tsukisu = 8 THEN ROUND(C.Net * CASE WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END / 100, 0) END), 0) AS H8,
-                   ISNULL(SUM(CASE WHEN C.Tsukisu = 9 THEN ROUND(C.Net * CASE WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END / 100, 0) END), 0) AS H9,
-                   ISNULL(SUM(CASE WHEN C.Tsukisu = 10 THEN ROUND(C.Net * CASE WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END / 100, 0) END), 0) AS H10,
-                   ISNULL(SUM(CASE WHEN C.Tsukisu = 11 THEN ROUND(C.Net * CASE WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END / 100, 0) END), 0) AS H11,
-                   ISNULL(SUM(CASE WHEN C.Tsukisu = 12 THEN ROUND(C.Net * CASE WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END / 100, 0) END), 0) AS H12,
-                   ISNULL(SUM(CASE WHEN C.Tsukisu = 13 THEN ROUND(C.Net * CASE WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END / 100, 0) END), 0) AS H13
+                   ISNULL(SUM(CASE WHEN C.Tsukisu = 1 THEN ROUND(C.Net * CASE WHEN P.BumonNaibuID = 0 THEN 1 WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END, 0) END), 0) AS H1,
+                   ISNULL(SUM(CASE WHEN C.Tsukisu = 2 THEN ROUND(C.Net * CASE WHEN P.BumonNaibuID = 0 THEN 1 WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END, 0) END), 0) AS H2,
+                   ISNULL(SUM(CASE WHEN C.Tsukisu = 3 THEN ROUND(C.Net * CASE WHEN P.BumonNaibuID = 0 THEN 1 WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END, 0) END), 0) AS H3,
+                   ISNULL(SUM(CASE WHEN C.Tsukisu = 4 THEN ROUND(C.Net * CASE WHEN P.BumonNaibuID = 0 THEN 1 WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END, 0) END), 0) AS H4,
+                   ISNULL(SUM(CASE WHEN C.Tsukisu = 5 THEN ROUND(C.Net * CASE WHEN P.BumonNaibuID = 0 THEN 1 WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END, 0) END), 0) AS H5,
+                   ISNULL(SUM(CASE WHEN C.Tsukisu = 6 THEN ROUND(C.Net * CASE WHEN P.BumonNaibuID = 0 THEN 1 WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END, 0) END), 0) AS H6,
+                   ISNULL(SUM(CASE WHEN C.Tsukisu = 7 THEN ROUND(C.Net * CASE WHEN P.BumonNaibuID = 0 THEN 1 WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END, 0) END), 0) AS H7,
+                   ISNULL(SUM(CASE WHEN C.Tsukisu = 8 THEN ROUND(C.Net * CASE WHEN P.BumonNaibuID = 0 THEN 1 WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END, 0) END), 0) AS H8,
+                   ISNULL(SUM(CASE WHEN C.Tsukisu = 9 THEN ROUND(C.Net * CASE WHEN P.BumonNaibuID = 0 THEN 1 WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END, 0) END), 0) AS H9,
+                   ISNULL(SUM(CASE WHEN C.Tsukisu = 10 THEN ROUND(C.Net * CASE WHEN P.BumonNaibuID = 0 THEN 1 WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END, 0) END), 0) AS H10,
+                   ISNULL(SUM(CASE WHEN C.Tsukisu = 11 THEN ROUND(C.Net * CASE WHEN P.BumonNaibuID = 0 THEN 1 WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END, 0) END), 0) AS H11,
+                   ISNULL(SUM(CASE WHEN C.Tsukisu = 12 THEN ROUND(C.Net * CASE WHEN P.BumonNaibuID = 0 THEN 1 WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END, 0) END), 0) AS H12,
+                   ISNULL(SUM(CASE WHEN C.Tsukisu = 13 THEN ROUND(C.Net * CASE WHEN P.BumonNaibuID = 0 THEN 1 WHEN CAST(@KessanShiwake AS int) = 1 THEN ISNULL(R.HaifuRitsu, 0) ELSE ISNULL(R.HaifuRitsuKessanNashi, 0) END, 0) END), 0) AS H13
           FROM Pair AS P
          CROSS JOIN M_ZaiKanjoKamoku AS K
           LEFT JOIN Cost AS C ON C.KansetsuhiNaibuID = P.KansetsuhiNaibuID AND C.KamokuNaibuID = K.KamokuNaibuID
@@ -2689,8 +2698,10 @@ GO
 -- (M_ZaiBumonHojoKamokuZandaka) the journal names, as UF_ZaiFwGetShiwakeTsukiMeisai sorts the vouchers into months; with
 -- @ModeFlg 1 (054 ZaiFwPjGenkaCalcLogic's project calculation, 007 ZaiFwPjCalcDac.ProjectCalc) also the monthly totals of
 -- each project (KyotsuhiBumon 5) and indirect-cost (6) department and account, one row per month (M_ZaiProjectKamokuZandaka,
--- month 0, the opening row, kept); the allocation of indirect costs to projects (M_ZaiProjectHaifuHassei) is not in the
--- code and is not made. Every month is recalculated, so the month ranges and the other @ModeFlg values (0 opening, 2
+-- month 0, the opening row, kept), and the allocation of each indirect-cost department's change of the month to the
+-- projects its user gave rates for (M_ZaiProjectHaifuHassei: the change, debit - credit for a debit account, credit -
+-- debit for a credit account, x the month's rate M_ZaiProjectHaifuRitsu, a fraction, rounded; with and without the
+-- settlement vouchers), which the indirect-cost check (007 ZaiFwPjCalcDac.CheckKansetsuhi) compares with the change. Every month is recalculated, so the month ranges and the other @ModeFlg values (0 opening, 2
 -- monthly, 3 departments; 024's doc also names 1 the carry-forward month, which no caller passes) ask for no less than is
 -- done; @HojinKojinKbn is taken and not used.
 CREATE PROCEDURE UP_ZaiFw2ZandakaCalc
@@ -2985,6 +2996,18 @@ SELECT @JimushoID, @NaibuID, L.BumonNaibuID, L.KamokuNaibuID, CAST(L.KiKbnN AS n
   JOIN M_CmmZaiKomonsakiBumonInfo AS B ON B.JimushoID = @JimushoID AND B.NaibuID = @NaibuID AND B.BumonNaibuID = L.BumonNaibuID
                                      AND B.KyotsuhiBumon IN ('5', '6')
  GROUP BY L.BumonNaibuID, L.KamokuNaibuID, L.KiKbnN, L.Tsukisu;
+DELETE FROM M_ZaiProjectHaifuHassei WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND KiKbn IN ('0', '1');
+INSERT INTO M_ZaiProjectHaifuHassei (JimushoID, NaibuID, BumonNaibuID, KansetsuhiNaibuID, KamokuNaibuID, KiKbn, Tsukisu, HaifuHasseiGaku, HaifuHasseiGakuKessanNashi, LastUpdateUserID, LastUpdateTime)
+SELECT @JimushoID, @NaibuID, R.BumonNaibuID, Z.BumonNaibuID, Z.KamokuNaibuID, Z.KiKbn, Z.Tsukisu,
+       ROUND(CASE WHEN K.KariKashiKbn = '1' THEN Z.KashikataHasseiGaku - Z.KarikataHasseiGaku ELSE Z.KarikataHasseiGaku - Z.KashikataHasseiGaku END * ISNULL(R.HaifuRitsu, 0), 0),
+       ROUND(CASE WHEN K.KariKashiKbn = '1' THEN Z.KashikataHasseiGakuKessanNashi - Z.KarikataHasseiGakuKessanNashi ELSE Z.KarikataHasseiGakuKessanNashi - Z.KashikataHasseiGakuKessanNashi END * ISNULL(R.HaifuRitsuKessanNashi, 0), 0),
+       @UpdateUserID, GETDATE()
+  FROM M_ZaiProjectKamokuZandaka AS Z
+  JOIN M_CmmZaiKomonsakiBumonInfo AS B ON B.JimushoID = @JimushoID AND B.NaibuID = @NaibuID AND B.BumonNaibuID = Z.BumonNaibuID AND B.KyotsuhiBumon = '6'
+  JOIN M_ZaiProjectHaifuRitsu AS R ON R.JimushoID = @JimushoID AND R.NaibuID = @NaibuID AND R.KansetsuhiNaibuID = Z.BumonNaibuID
+                                  AND R.KiKbn = Z.KiKbn AND R.Tsukisu = Z.Tsukisu
+  JOIN M_ZaiKanjoKamoku AS K ON K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID AND K.KamokuNaibuID = Z.KamokuNaibuID
+ WHERE Z.JimushoID = @JimushoID AND Z.NaibuID = @NaibuID AND Z.Tsukisu <> 0;
 END
 GO
 

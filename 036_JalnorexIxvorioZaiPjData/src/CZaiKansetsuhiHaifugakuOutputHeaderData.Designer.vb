@@ -605,7 +605,7 @@ Partial Public Class CZaiKansetsuhiHaifugakuOutputHeaderData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiKansetsuhiHaifugakuOutputHeaderRow(ByVal Tsukisu As Integer, ByVal KansetsuhiNaibuID As Integer, ByVal Renban As Integer, ByVal BumonKakko1 As String, ByVal BumonID As Integer, ByVal BumonName As String, ByVal BumonKakko2 As String, ByVal FromJigyoNendoGGG As String, ByVal FromJigyoNendoYY As Integer, ByVal FromJigyoNendoMM As Integer, ByVal FromJigyoNendoDD As Integer, ByVal TeishutsuGengo As String, ByVal TeishutsuNen As Integer, ByVal TeishutsuTsuki As Integer, ByVal HaifuGakuKbn As String, ByVal ToJigyoNendoGGG As String, ByVal ToJigyoNendoYY As Integer, ByVal ToJigyoNendoMM As Integer, ByVal ToJigyoNendoDD As Integer, ByVal Tanni As String, ByVal HaifuKijunCode As String, ByVal PjCode1 As String, ByVal PjName1 As String, ByVal Haifuritsu1 As String, ByVal HasuKbn1 As String, ByVal HaifuKijunGaku1 As String) As C_ZaiKansetsuhiHaifugakuOutputHeaderRow
+        Public Overloads Function AddC_ZaiKansetsuhiHaifugakuOutputHeaderRow(ByVal Tsukisu As Integer, ByVal KansetsuhiNaibuID As Integer, ByVal Renban As Integer, ByVal BumonKakko1 As String, ByVal BumonID As String, ByVal BumonName As String, ByVal BumonKakko2 As String, ByVal FromJigyoNendoGGG As String, ByVal FromJigyoNendoYY As Integer, ByVal FromJigyoNendoMM As Integer, ByVal FromJigyoNendoDD As Integer, ByVal TeishutsuGengo As String, ByVal TeishutsuNen As Integer, ByVal TeishutsuTsuki As Integer, ByVal HaifuGakuKbn As String, ByVal ToJigyoNendoGGG As String, ByVal ToJigyoNendoYY As Integer, ByVal ToJigyoNendoMM As Integer, ByVal ToJigyoNendoDD As Integer, ByVal Tanni As String, ByVal HaifuKijunCode As String, ByVal PjCode1 As String, ByVal PjName1 As String, ByVal Haifuritsu1 As String, ByVal HasuKbn1 As String, ByVal HaifuKijunGaku1 As String) As C_ZaiKansetsuhiHaifugakuOutputHeaderRow
             Dim rowC_ZaiKansetsuhiHaifugakuOutputHeaderRow As C_ZaiKansetsuhiHaifugakuOutputHeaderRow = CType(Me.NewRow,C_ZaiKansetsuhiHaifugakuOutputHeaderRow)
             Dim columnValuesArray() As Object = New Object() {Tsukisu, KansetsuhiNaibuID, Renban, BumonKakko1, BumonID, BumonName, BumonKakko2, FromJigyoNendoGGG, FromJigyoNendoYY, FromJigyoNendoMM, FromJigyoNendoDD, TeishutsuGengo, TeishutsuNen, TeishutsuTsuki, HaifuGakuKbn, ToJigyoNendoGGG, ToJigyoNendoYY, ToJigyoNendoMM, ToJigyoNendoDD, Tanni, HaifuKijunCode, PjCode1, PjName1, Haifuritsu1, HasuKbn1, HaifuKijunGaku1}
             rowC_ZaiKansetsuhiHaifugakuOutputHeaderRow.ItemArray = columnValuesArray
@@ -675,7 +675,7 @@ Partial Public Class CZaiKansetsuhiHaifugakuOutputHeaderData
             MyBase.Columns.Add(Me.columnRenban)
             Me.columnBumonKakko1 = New Global.System.Data.DataColumn("BumonKakko1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBumonKakko1)
-            Me.columnBumonID = New Global.System.Data.DataColumn("BumonID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnBumonID = New Global.System.Data.DataColumn("BumonID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBumonID)
             Me.columnBumonName = New Global.System.Data.DataColumn("BumonName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBumonName)
@@ -719,6 +719,12 @@ Partial Public Class CZaiKansetsuhiHaifugakuOutputHeaderData
             MyBase.Columns.Add(Me.columnHasuKbn1)
             Me.columnHaifuKijunGaku1 = New Global.System.Data.DataColumn("HaifuKijunGaku1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHaifuKijunGaku1)
+            ' The projects' columns 2-8, which 086 ZaiPjHaifugakuOutputCreateLogic fills by name as column 1 (PjCode{n}, ...).
+            For n As Integer = 2 To 8
+                For Each name As String In {"PjCode", "PjName", "Haifuritsu", "HasuKbn", "HaifuKijunGaku"}
+                    MyBase.Columns.Add(New Global.System.Data.DataColumn(name & n, GetType(String), Nothing, Global.System.Data.MappingType.Element))
+                Next
+            Next
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnTsukisu, Me.columnKansetsuhiNaibuID, Me.columnRenban}, true))
             Me.columnTsukisu.AllowDBNull = false
             Me.columnKansetsuhiNaibuID.AllowDBNull = false
@@ -958,10 +964,10 @@ Partial Public Class CZaiKansetsuhiHaifugakuOutputHeaderData
             End Set
         End Property
         
-        Public Property BumonID() As Integer
+        Public Property BumonID() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiKansetsuhiHaifugakuOutputHeader.BumonIDColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKansetsuhiHaifugakuOutputHeader.BumonIDColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKansetsuhiHaifugakuOutputHeader' にある列 'BumonID' の値は DBNull です。", e)
                 End Try

@@ -445,7 +445,7 @@ Partial Public Class CZaiKansetsuhiHaifugakuOutputMeisaiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiKansetsuhiHaifugakuOutputMeisaiRow(ByVal KasenKbn As String, ByVal Tsukisu As Integer, ByVal KansetsuhiNaibuID As Integer, ByVal Renban As Integer, ByVal GyoRenban As Integer, ByVal Kakko1 As String, ByVal KamokuName As String, ByVal Kakko2 As String, ByVal KamokuCode As Integer, ByVal AmikakeKbn As String) As C_ZaiKansetsuhiHaifugakuOutputMeisaiRow
+        Public Overloads Function AddC_ZaiKansetsuhiHaifugakuOutputMeisaiRow(ByVal KasenKbn As String, ByVal Tsukisu As Integer, ByVal KansetsuhiNaibuID As Integer, ByVal Renban As Integer, ByVal GyoRenban As Integer, ByVal Kakko1 As String, ByVal KamokuName As String, ByVal Kakko2 As String, ByVal KamokuCode As String, ByVal AmikakeKbn As String) As C_ZaiKansetsuhiHaifugakuOutputMeisaiRow
             Dim rowC_ZaiKansetsuhiHaifugakuOutputMeisaiRow As C_ZaiKansetsuhiHaifugakuOutputMeisaiRow = CType(Me.NewRow,C_ZaiKansetsuhiHaifugakuOutputMeisaiRow)
             Dim columnValuesArray() As Object = New Object() {KasenKbn, Tsukisu, KansetsuhiNaibuID, Renban, GyoRenban, Kakko1, KamokuName, Kakko2, KamokuCode, AmikakeKbn}
             rowC_ZaiKansetsuhiHaifugakuOutputMeisaiRow.ItemArray = columnValuesArray
@@ -501,10 +501,14 @@ Partial Public Class CZaiKansetsuhiHaifugakuOutputMeisaiData
             MyBase.Columns.Add(Me.columnKamokuName)
             Me.columnKakko2 = New Global.System.Data.DataColumn("Kakko2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKakko2)
-            Me.columnKamokuCode = New Global.System.Data.DataColumn("KamokuCode", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKamokuCode = New Global.System.Data.DataColumn("KamokuCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamokuCode)
             Me.columnAmikakeKbn = New Global.System.Data.DataColumn("AmikakeKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAmikakeKbn)
+            ' The amounts of the line's columns 1-8, which 086 ZaiPjHaifugakuOutputCreateLogic fills by name (Kingaku{n}).
+            For n As Integer = 1 To 8
+                MyBase.Columns.Add(New Global.System.Data.DataColumn("Kingaku" & n, GetType(Decimal), Nothing, Global.System.Data.MappingType.Element))
+            Next
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -848,10 +852,10 @@ Partial Public Class CZaiKansetsuhiHaifugakuOutputMeisaiData
             End Set
         End Property
         
-        Public Property KamokuCode() As Integer
+        Public Property KamokuCode() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiKansetsuhiHaifugakuOutputMeisai.KamokuCodeColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKansetsuhiHaifugakuOutputMeisai.KamokuCodeColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKansetsuhiHaifugakuOutputMeisai' にある列 'KamokuCode' の値は DBNull です。", e)
                 End Try

@@ -334,7 +334,8 @@ Public Class ZaiPjHaifugakuOutputCreateLogic
 		' order. ImportRow appends them to ChohyoOrderExData.
 		Dim r As DataRow
 		For Each r In chohyoOrderExRows
-			ChohyoOrderExData.V_ZaiChohyoOrderEx.ImportRow(r)
+			' Me.: the local chohyoOrderExData is the same name in VB, and the rows would go back into it.
+			Me.ChohyoOrderExData.V_ZaiChohyoOrderEx.ImportRow(r)
 		Next
 
 		chohyoOrderExData.Dispose()

@@ -8,7 +8,8 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' 5, with its dates), 仕入高 (611) made a project account of the cost element 材料費 (an element Zairyohi of its own,
 ''' M_ZaiYosoShikibetsu, on a total account 材料費 that 611 totals into: the seed names no cost elements) and, where
 ''' figures are read, the project's budget of 50,000 on 611 and its April purchase of 8,800; for the profit-and-loss and
-''' allocation sheets, the line of 611 in their report (WithReportLine); all of it, and what the jobs store, is removed at the end.
+''' allocation sheets, the line of 611 in their report (WithReportLine) and, for the allocation, the indirect-cost
+''' department B63 with its rate to B62 and its own April purchase; all of it, and what the jobs store, is removed at the end.
 ''' </summary>
 <Collection("Database")>
 Public Class BPjJobTests
@@ -16,6 +17,7 @@ Public Class BPjJobTests
     Private Const BumonNaibuID As Integer = 99621
     Private Const SerialNumber As Integer = 99621
     Private Const GokeiNaibuID As Integer = 99621
+    Private Const KansetsuhiNaibuID As Integer = 99622
     Private Const ReportLine As Integer = 611
 
     <Fact>
@@ -131,6 +133,43 @@ Public Class BPjJobTests
         Assert.Matches(" KamokuName: 仕入高", text)
         Assert.Matches(" PjCode1: B62", text)
         Assert.Matches(New System.Text.RegularExpressions.Regex(" HasseiKin1: 8,800\r?$", System.Text.RegularExpressions.RegexOptions.Multiline), text)
+    End Sub
+
+    ''' <summary>The indirect-cost allocation sheet (frmZaiPjHaifugakuOutput), April printed: the April purchase of the
+    ''' indirect-cost department B63, allocated wholly to the project B62 (the rate its user gives), on the report line of 611
+    ''' under the department's own column and the project's.</summary>
+    <Fact>
+    Public Sub HaifugakuOutputPrintsTheAllocatedPurchaseOnItsLine()
+        Dim job As New BMenuJob(Function(f) False)
+        Dim reports As String() = Nothing
+        WithProject(False, Sub() WithReportLine(Sub()
+                                                    Try
+                                                        Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, @p0, 'B63', N'B63間接費', '', '6', '0', '0', '0', 1)", KansetsuhiNaibuID)
+                                                        Db.Exec("INSERT INTO M_ZaiProjectHaifuRitsu (JimushoID, NaibuID, KiKbn, KansetsuhiNaibuID, BumonNaibuID, Tsukisu, HaifuRitsu, HaifuRitsuKessanNashi, HasuFutan, HasuFutanKessanNashi, HaifuKijunGaku, HaifuKijunGakuKessanNashi) VALUES ('0001', 1, '1', @p0, @p1, 1, 1, 1, 0, 0, 0, 0)", KansetsuhiNaibuID, BumonNaibuID)
+                                                        Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 6, @p2, 8800, 1, 8800, 8800)",
+                                                                SerialNumber + 1, New Date(2026, 4, 25), KansetsuhiNaibuID)
+                                                        reports = Printed.Reports("ZaiPjHaifugakuOutputEdit", Sub()
+                                                                                                                  job.Run("mnuPjKeisan", Sub(screen) BMenuJob.Press(screen, 10), behindCheck:=True)
+                                                                                                                  job.Run("mnuPjHaifugakuOutput", Sub(screen) PrintApril(screen), behindCheck:=True)
+                                                                                                              End Sub)
+                                                    Finally
+                                                        Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber + 1)
+                                                        Db.Exec("DELETE FROM M_ZaiProjectHaifuHassei WHERE JimushoID = '0001' AND NaibuID = 1 AND KansetsuhiNaibuID = @p0", KansetsuhiNaibuID)
+                                                        Db.Exec("DELETE FROM M_ZaiProjectHaifuRitsu WHERE JimushoID = '0001' AND NaibuID = 1 AND KansetsuhiNaibuID = @p0", KansetsuhiNaibuID)
+                                                        For Each table As String In {"M_ZaiProjectKamokuZandaka", "M_ZaiBumonKamokuZandaka", "M_CmmZaiKomonsakiBumonInfo"}
+                                                            Db.Exec("DELETE FROM " & table & " WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", KansetsuhiNaibuID)
+                                                        Next
+                                                    End Try
+                                                End Sub))
+        Assert.Empty(job.Errors)
+        Dim text As String = Assert.Single(reports)
+        Assert.Matches(" PjCode1: B63", text)
+        Assert.Matches(" PjCode2: B62", text)
+        Assert.Matches(" KamokuName\(1\): 仕入高", text)
+        ' The department's own column (what it hands out) and the project's (its share, the whole: rate 100).
+        Assert.Matches(New System.Text.RegularExpressions.Regex(" Kingaku1\(1\): +8,800\r?$", System.Text.RegularExpressions.RegexOptions.Multiline), text)
+        Assert.Matches(New System.Text.RegularExpressions.Regex(" Haifuritsu2: 100\r?$", System.Text.RegularExpressions.RegexOptions.Multiline), text)
+        Assert.Matches(New System.Text.RegularExpressions.Regex(" Kingaku2\(1\): +8,800\r?$", System.Text.RegularExpressions.RegexOptions.Multiline), text)
     End Sub
 
     ''' <summary>Rule of the project registration (frmZaiPjInput): an end date before the start is refused on the end date, and nothing is stored.</summary>
