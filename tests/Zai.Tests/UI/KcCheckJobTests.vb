@@ -3,15 +3,15 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 
 ''' <summary>
 ''' Page 10's check jobs from their menu buttons. 10-32 消費税計算内訳表チェック: April typed in its period dialog and OK; the breakdown screen
-''' shows its first breakdown (課税標準額) with the April sale's account and its 10% total row, and F12 closes it, leaving no
-''' lock. (Its amount columns stand in designer data no .resx holds.)
+''' shows its first breakdown (課税標準額) with the April sale's account and its 10% total row, the sale's amounts under
+''' their headings (税抜取引 本体金額 110,000, 消費税 11,000, 課税売上高 110,000), and F12 closes it, leaving no lock.
 ''' </summary>
 <Collection("Database")>
 Public Class KcCheckJobTests
 
     <Fact>
     Public Sub TheBreakdownShowsTheMonthsSaleAndF12LeavesNoLock()
-        Dim shown As String = Nothing, opened As String = Nothing
+        Dim shown As String = Nothing, opened As String = Nothing, amounts As String = Nothing
         Dim job As New BMenuJob(Function(f)
                                     If f.GetType().Name <> "frmZaiKcShohizeiErrorCheckKikanSettei" Then Return False
                                     DirectCast(f.Controls.Find("uclFromCheckKikan", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
@@ -27,6 +27,8 @@ Public Class KcCheckJobTests
                                                       opened = screen.Name
                                                       Dim sheets = {"shtKazeiList", "shtGokeiList"}.Select(Function(n) screen.Controls.Find(n, True).OfType(Of Sheet)().First(Function(s) s.Visible))
                                                       shown = screen.Controls.Find("cboUchiwakehyo", True).Single().Text & ":" & String.Join("|", sheets.Select(Function(s) s(0, 0).Text))
+                                                      Dim view = DirectCast(GetType(GridBase).GetProperty("View", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(sheets.First()), DataGridView)
+                                                      amounts = String.Join("|", view.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText & "=" & Convert.ToString(view(c.Index, 0).FormattedValue)))
                                                       BMenuJob.Press(screen, 12)
                                                       Assert.True(screen.IsDisposed, "F12 left the screen open")
                                                   End Sub)
@@ -36,6 +38,8 @@ Public Class KcCheckJobTests
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
         Assert.Equal("frmZaiKcShohizeiKeisanUchiwakeHyo", opened)
         Assert.Equal("課税標準額:売上高|10%税率分合計", shown)
+        Assert.Contains("税抜取引 本体金額=110,000|消費税=11,000|", amounts)
+        Assert.Contains("|課税売上高=110,000|", amounts)
         Assert.Equal(0L, CLng(PMsPage01JobTests.Scalar("SELECT COUNT(*) FROM T_FwkExclusion")))
     End Sub
 
