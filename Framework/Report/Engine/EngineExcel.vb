@@ -19,14 +19,19 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
         End Property
 
         ''' <summary>
-        ''' ブックを開く（初回は新しいブックを作り、以降は同じブックに書く）
+        ''' ブックを開く（初回は新しいブックを作り、定義体のクラスがあればそのシートと見出しを置く。以降は同じブックに書く）
         ''' </summary>
         Public Overrides Sub FormOpen(ByVal formName As String, Optional ByVal newPage As Boolean = True)
             MyBase.FormOpen(formName, newPage)
             If m_XlsCreator Is Nothing Then
                 m_XlsCreator = New ExcelCreator.XlsCreator()
                 m_XlsCreator.CreateBook(IO.Path.Combine(IO.Path.GetTempPath(), "ReportPrint", formName & "-" & DateTime.Now.ToString("yyyyMMdd-HHmmss-fff") & ".xlsx"), 1)
-                m_XlsCreator.SheetName = formName
+                Dim form As Type = ReportOutput.LoadEditType(formName)
+                If form IsNot Nothing AndAlso GetType(ExcelForm).IsAssignableFrom(form) Then
+                    DirectCast(Activator.CreateInstance(form), ExcelForm).Lay(m_XlsCreator)
+                Else
+                    m_XlsCreator.SheetName = formName
+                End If
             End If
         End Sub
 

@@ -112,9 +112,9 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
         End Function
 
         ''' <summary>
-        ''' 編集クラスの型（読み込み済みのアセンブリになければ実行フォルダの Zai.*.Report.dll を読み込んで探す）
+        ''' 編集クラス（または Excel の定義体 ExcelForm）の型（読み込み済みのアセンブリになければ実行フォルダの Zai.*.Report.dll を読み込んで探す）
         ''' </summary>
-        Private Shared Function LoadEditType(ByVal className As String) As Type
+        Friend Shared Function LoadEditType(ByVal className As String) As Type
             Dim t As Type = FindEditType(className)
             If t Is Nothing Then
                 Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
@@ -144,7 +144,7 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
                     If t Is Nothing OrElse t.IsAbstract OrElse Not String.Equals(t.Name, className, StringComparison.Ordinal) Then
                         Continue For
                     End If
-                    If GetType(AREditBase).IsAssignableFrom(t) OrElse GetType(EditBase).IsAssignableFrom(t) Then
+                    If GetType(AREditBase).IsAssignableFrom(t) OrElse GetType(EditBase).IsAssignableFrom(t) OrElse GetType(ExcelForm).IsAssignableFrom(t) Then
                         Return t
                     End If
                 Next

@@ -16,6 +16,18 @@ Public Class CCfPeriodReportsTests
 
     ''' <summary>Takes in the voucher through 08-31, prints the list by its menu button, and returns the report's text.</summary>
     Private Shared Function PrintAfterPeriod(menuID As String, edit As String) As String
+        Dim job As New BMenuJob(Function(f) False)
+        Dim reports As String() = Nothing
+        AfterPeriod(Sub() reports = Printed.Reports(edit, Sub() job.Run(menuID, Sub(frm)
+                                                                                 DirectCast(frm.Controls.Find("optPdf", True)(0), RadioButton).Checked = True
+                                                                                 BMenuJob.Press(frm, 9)
+                                                                             End Sub)))
+        Assert.Empty(job.Errors)
+        Return Assert.Single(reports)
+    End Function
+
+    ''' <summary>Writes the voucher, takes it in through 08-31's F10 (cash flow on), runs the body, and removes them.</summary>
+    Friend Shared Sub AfterPeriod(body As Action)
         Dim context = Program.CreateMenu().UserContext
         Dim info = DirectCast(New ZaiBasicInfoDac().SelectInfo(context.JimushoID, context.Komonsaki.NaibuID), ZaiBasicInfoData)
         Dim before As Object() = Kept.Select(Function(c) info.M_ZaiBasicInfo(0)(c)).ToArray()
@@ -23,18 +35,13 @@ Public Class CCfPeriodReportsTests
         Call New ZaiBasicInfoDac().UpdateInfo(info)
         Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 99852, 0, '0', @p0, 2, 110000, 5, 110000, 110000)", New Date(2026, 4, 10))
         Dim period As New BMenuJob(Function(f) False)
-        Dim job As New BMenuJob(Function(f) False)
-        Dim reports As String() = Nothing
         Try
             CCfCashFlowOn.Run(Nothing, Sub()
                                            period.Run("mnuCfKeisanKikanSettei", Sub(frm)
                                                                                     DirectCast(frm.Controls.Find("optKeisanKikankbn1", True)(0), RadioButton).Checked = True
                                                                                     BMenuJob.Press(frm, 10)
                                                                                 End Sub)
-                                           reports = Printed.Reports(edit, Sub() job.Run(menuID, Sub(frm)
-                                                                                                    DirectCast(frm.Controls.Find("optPdf", True)(0), RadioButton).Checked = True
-                                                                                                    BMenuJob.Press(frm, 9)
-                                                                                                End Sub))
+                                           body()
                                        End Sub)
         Finally
             Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99852")
@@ -49,9 +56,7 @@ Public Class CCfPeriodReportsTests
             Call New ZaiBasicInfoDac().UpdateInfo(info)
         End Try
         Assert.Empty(period.Errors)
-        Assert.Empty(job.Errors)
-        Return Assert.Single(reports)
-    End Function
+    End Sub
 
     ''' <summary>The printed items standing on the line (the same height) of the item that shows the text.</summary>
     Private Shared Function LineOf(report As String, text As String) As String
