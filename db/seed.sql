@@ -1440,6 +1440,21 @@ SELECT JimushoID, NaibuID, 1, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn,
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT JimushoID, NaibuID, 1, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime
   FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 5 AND HyoKbn <> 3;
+-- the lines of the closing statements (032 ZaiKsCreateChukanKessanBusinessLogic.GetChohyoNumber: report 7 for the seeded
+-- paper kind KessanYoshiShuruiKbn '0'; ZaiKsCreateChukanHikakuBusinessLogic: report 9 for the comparison statements),
+-- tables HyoKbn 1 assets, 2 liabilities, 4 profit and loss, 5 selling and administrative expenses (.5.vb ProcKanjoshiki):
+-- one line per seeded account in code order, the compound-entry account 999 left out as in report 5, its name and amount
+-- in the left column (HaichiKbn 'L', the names of ZaiKsConst.HaichiKbn that .6.vb SetZandakLCR and .7.vb CopyNameToNameLR read)
+INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+SELECT K.JimushoID, K.NaibuID, C.ChohyoNumber, CASE WHEN K.KamokuCode < 300 THEN 1 WHEN K.KamokuCode < 500 THEN 2 WHEN K.KamokuCode < 700 THEN 4 ELSE 5 END, K.KamokuCode, 0, N'0', N'P', N'0', N'0', N'0', N'0', N'0', N'0', 1, N'L', 0, 0, 0, 1, N'zai01', N'2026-04-01'
+  FROM M_ZaiKanjoKamoku AS K CROSS JOIN (SELECT 7 AS ChohyoNumber UNION ALL SELECT 9) AS C WHERE K.JimushoID = N'0001' AND K.NaibuID = 1 AND K.KamokuCode <> 999;
+INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+SELECT K.JimushoID, K.NaibuID, C.ChohyoNumber, CASE WHEN K.KamokuCode < 300 THEN 1 WHEN K.KamokuCode < 500 THEN 2 WHEN K.KamokuCode < 700 THEN 4 ELSE 5 END, K.KamokuCode, N'1', N'0', K.KamokuNaibuID, K.KamokuCode, K.KamokuCodeChar, 1, N'zai01', N'2026-04-01'
+  FROM M_ZaiKanjoKamoku AS K CROSS JOIN (SELECT 7 AS ChohyoNumber UNION ALL SELECT 9) AS C WHERE K.JimushoID = N'0001' AND K.NaibuID = 1 AND K.KamokuCode <> 999;
+-- the range of the fixed-asset accounts whose deductions the statements clear (ProcGassan, .5.vb: it reads the accounts under
+-- the element RangeKoteishisanKashidaore, and a range with no account is Nothing): the tangible fixed assets' head 12
+-- (RangeYukeiKoteiShisan above)
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeKoteishisanKashidaore', N'12', N'0', N'zai01', N'2026-04-01');
 -- The sign each account and total account carries into its total (TotalSeifuKbn / SeifuKbn): the code reads 'P' (plus) or
 -- 'M' (minus), as the detailed-output settings write it (019 frmZaiSpShosaiSettei.3.vb:186); the seeded ones all add.
 UPDATE M_ZaiKanjoKamoku SET TotalSeifuKbn = N'P' WHERE JimushoID = N'0001' AND NaibuID = 1;

@@ -111,6 +111,12 @@ Namespace GrapeCity.ActiveReports
             If rpt.IsCancelled Then Return
 
             Dim rows As List(Of Object) = OpenData(rpt.DataSource, rpt.DataMember)
+            ' A bound table's columns are fields even when it holds no record (FetchData reads them at the end).
+            If TypeOf rpt.DataSource Is DataTable Then
+                For Each c As DataColumn In DirectCast(rpt.DataSource, DataTable).Columns
+                    rpt.Fields.Add(c.ColumnName)
+                Next
+            End If
             Dim recordIndex As Integer = 0
             Dim prevValues As Object() = Nothing
             Dim prevKeys As Object() = Nothing

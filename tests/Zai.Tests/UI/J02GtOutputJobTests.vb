@@ -23,10 +23,7 @@ Public Class J02GtOutputJobTests
         Using con As SqlConnection = Connection.Create("Pap05DB")
             con.Open()
             Try
-                Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
-                          "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
-                          "VALUES ('0001', 1, @p0, 0, '0', 901, @p1, 2, 0, 110000, 110000, 0, 0, '0', '0', 0, '2', 5, 0, 110000, 110000, 11000, 0, '1', '5', 10, '1', 110000, N'J02売上', 0, 1)",
-                     SerialNumber, New Date(2026, 4, 10))
+                InsertVoucher(con)
                 job.Run(menuID, Sub(screen)
                                     For Each month As String In months.Split(" "c)
                                         DirectCast(screen.Controls.Find(month, True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
@@ -36,7 +33,7 @@ Public Class J02GtOutputJobTests
                                     BMenuJob.Press(screen, 9)
                                 End Sub)
             Finally
-                Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber)
+                DeleteVoucher(con)
             End Try
         End Using
         Dim printed = Directory.GetFiles(dir, reportClass & "-*").Except(before).ToArray()
@@ -99,6 +96,18 @@ Public Class J02GtOutputJobTests
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
         Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
         Assert.Contains("110,000", result.Text)
+    End Sub
+
+    ''' <summary>The test's April voucher: 普通預金 110,000 to 売上高 (its 11,000 tax kept in the voucher).</summary>
+    Friend Shared Sub InsertVoucher(ByVal con As SqlConnection)
+        Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
+                          "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
+                          "VALUES ('0001', 1, @p0, 0, '0', 901, @p1, 2, 0, 110000, 110000, 0, 0, '0', '0', 0, '2', 5, 0, 110000, 110000, 11000, 0, '1', '5', 10, '1', 110000, N'J02売上', 0, 1)",
+             SerialNumber, New Date(2026, 4, 10))
+    End Sub
+
+    Friend Shared Sub DeleteVoucher(ByVal con As SqlConnection)
+        Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber)
     End Sub
 
     Friend Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)

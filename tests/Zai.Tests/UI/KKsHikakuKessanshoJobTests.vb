@@ -12,15 +12,13 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' 80,000 in the current column. The test writes what the seed leaves to the client's creation or to the user: the
 ''' client's closing statement and its 23 equity lines with nothing entered (M_ZaiKessansho, M_ZaiKessanshoKabunushi, as
 ''' 031 ZaiFw2CreateKomonsakiLogic makes them; the screen's Load reads them), the style's comparison year "0" (the
-''' current year, F6), a report order line for 売掛金 on the asset side of report 9 (M_ZaiChohyoOrder and its account,
-''' M_ZaiChohyoInyoKamoku, which the view V_ZaiChohyoOrderEx joins) and the voucher; it puts all of it back at the end, and the statement
-''' rows the screen saves.
+''' current year, F6) and the voucher; it puts all of it back at the end, and the statement rows the screen saves. 売掛金
+''' prints on its seeded line of report 9.
 ''' </summary>
 <Collection("Database")>
 Public Class KKsHikakuKessanshoJobTests
 
     Private Const Serial As Integer = 8800994
-    Private Const Renban As Integer = 991
 
     <Fact>
     Public Sub F9PrintsTheComparisonBalanceSheet()
@@ -58,15 +56,11 @@ Public Class KKsHikakuKessanshoJobTests
                     Next
                 End If
                 Exec(con, "UPDATE M_ZaiOutputStyle SET HikakuKessanTaishoNendo = '0' WHERE JimushoID = '0001' AND NaibuID = 1")
-                Exec(con, "INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, ZeroOutputKbn, KingakuOutputKbn) VALUES ('0001', 1, 9, 1, @p0, '0', 'P', '0', '0', '0', '0', 1)", Renban)
-                Exec(con, "INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, InyoKamokuKbn, InyoKamokuNaibuID) VALUES ('0001', 1, 9, 1, @p0, '0', 3)", Renban)
                 Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 3, 80000, 5, 80000, 80000)",
                      Serial, New Date(2026, 5, 20))
                 job.Run("mnuKsHikakuKessanshoInput", Sub(screen) BMenuJob.Press(screen, 9))
             Finally
                 Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", Serial)
-                Exec(con, "DELETE FROM M_ZaiChohyoOrder WHERE JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 9 AND Renban = @p0", Renban)
-                Exec(con, "DELETE FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 9 AND GyoRenban = @p0", Renban)
                 Exec(con, "UPDATE M_ZaiOutputStyle SET HikakuKessanTaishoNendo = @p0 WHERE JimushoID = '0001' AND NaibuID = 1", nendo)
                 For Each table As String In empty
                     Exec(con, "DELETE FROM " & table & " WHERE JimushoID = '0001' AND NaibuID = 1")

@@ -1,11 +1,15 @@
+Imports System.Data.SqlClient
 Imports System.IO
+Imports System.Text.RegularExpressions
+Imports Jalnorex.Ixvorio.Framework.DataAccess
 Imports Jalnorex.Ixvorio.Zai.Fw.UI
 
 ''' <summary>
 ''' The closing statements (mnuKsKessanshoInput: 006 frmZaiKsInput on the seeded statement row and equity lines): the
 ''' conditions dialog answered with March and OK, the screen loads its pages; its F9 出力指示 opens the output dialog
 ''' (frmZaiKsOutput), whose F9 (no cover: its picture is in no part) prints through 004 ZaiKsKessanshoOutputEdit; F12
-''' closes the screen.
+''' closes the screen. With J02GtOutputJobTests' April voucher (普通預金 110,000 to 売上高) the balance sheet and the
+''' income statement print its figures on the seeded lines of their report (7, the seeded paper's).
 ''' </summary>
 <Collection("Database")>
 Public Class M2KsKessanshoJobTests
@@ -32,20 +36,30 @@ Public Class M2KsKessanshoJobTests
                                     End If
                                     Return False
                                 End Function)
-        job.Run("mnuKsKessanshoInput", Sub(screen)
-                                           Assert.Equal("決算書作成・出力", screen.Text)
-                                           BMenuJob.Press(screen, 9)
-                                           BMenuJob.Press(screen, 12)
-                                           closed = screen.IsDisposed
-                                       End Sub)
-        Assert.Empty(job.Errors)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                J02GtOutputJobTests.InsertVoucher(con)
+                job.Run("mnuKsKessanshoInput", Sub(screen)
+                                                   Assert.Equal("決算書作成・出力", screen.Text)
+                                                   BMenuJob.Press(screen, 9)
+                                                   BMenuJob.Press(screen, 12)
+                                                   closed = screen.IsDisposed
+                                               End Sub)
+            Finally
+                J02GtOutputJobTests.DeleteVoucher(con)
+            End Try
+        End Using
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
         Assert.DoesNotContain(job.Messages, Function(m) m.Contains("エラー"))
         Assert.True(output, "F9 opened no output dialog")
         Assert.True(closed, "F12 left the screen open")
         Dim printed As String() = Directory.GetFiles(dir, "ZaiKsKessanshoOutputEdit-*").Except(before).ToArray()
         Assert.True(printed.Length = 1, "F9 printed " & printed.Length & " files")
-        ' Report 7 (the statements on the seeded paper) holds no lines, a user's setting: the officers' page prints alone.
-        Assert.Contains("TextBox YakuinText1", File.ReadAllText(printed(0)))
+        Dim text As String = File.ReadAllText(printed(0))
+        Assert.Contains("TextBox YakuinText1", text)
+        Assert.Matches(New Regex(" KamokuName1: 普\s+通\s+預\s+金\r?\n(?:.*\r?\n)*?.* Kingaku: 110,000\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" KamokuNameL1: 売\s+上\s+高\r?\n(?:.*\r?\n)*?.* KingakuL: 110,000\r?$", RegexOptions.Multiline), text)
     End Sub
 
 End Class
