@@ -28,11 +28,12 @@ Public Class J02SwJobTests
     ''' 02-31: with April chosen on the month selector, a voucher typed into the input area (No. 77, 4/10, 普通預金 131 to
     ''' 売上高 511, 120,000 at the credit side's 10% outside tax) shows its tax 12,000; 確認 (F10) puts it into the list above
     ''' (No., accounts, amount and tax), and 伝票番号 (F11) with its number typed brings it back into the input area. Closing the
-    ''' screen saves it with its tax and leaves no client lock.
+    ''' screen (F12) saves it with its tax and leaves no client lock; on the screen pressed open again, 確認 with no voucher
+    ''' typed says what is missing, and 伝票番号 with the number brings the saved voucher back.
     ''' </summary>
     <Fact>
     Public Sub AVoucherTypedIsListedFoundAndSavedWithItsTax()
-        Dim typedTax As String = Nothing, listed As String = Nothing, found As String = Nothing
+        Dim typedTax As String = Nothing, listed As String = Nothing, found As String = Nothing, foundSaved As String = Nothing
         Dim saved As New List(Of String)()
         Dim locksLeft As Integer
         Dim job As New BMenuJob(Function(f)
@@ -65,9 +66,15 @@ Public Class J02SwJobTests
                                                      listed = String.Join(" ", list(r, 7, 0).Text, list(r, 12, 0).Text, list(r, 16, 0).Text, list(r, 17, 2).Text)
                                                  End If
                                              Next
+                                             Dim inputArea = Function(f As Form) String.Join(" ", {"txtDenpyoNumber", "uclKariKamokuCode", "uclKashiKamokuCode", "txtKingaku", "txtShohizeigaku"}.
+                                                                                               Select(Function(n) f.Controls.Find(n, True).Single().Text))
                                              BMenuJob.Press(screen, 11)
-                                             found = String.Join(" ", {"txtDenpyoNumber", "uclKariKamokuCode", "uclKashiKamokuCode", "txtKingaku", "txtShohizeigaku"}.
-                                                                      Select(Function(n) screen.Controls.Find(n, True).Single().Text))
+                                             found = inputArea(screen)
+                                             BMenuJob.Press(screen, 12)
+                                             Dim again As Form = job.Open("mnuSwShiwakeInput")
+                                             BMenuJob.Press(again, 10)
+                                             BMenuJob.Press(again, 11)
+                                             foundSaved = inputArea(again)
                                          End Sub)
         Finally
             Using con As SqlConnection = Connection.Create("Pap05DB")
@@ -89,6 +96,8 @@ Public Class J02SwJobTests
         Assert.Equal("12,000", typedTax)
         Assert.Equal("131 511 120,000 12,000", listed)
         Assert.Equal("77 131 511 120,000 12,000", found)
+        Assert.Contains(job.Messages, Function(m) m.Contains("伝票番号を入力してください。"))
+        Assert.Equal("77 131 511 120,000 12,000", foundSaved)
         Assert.Equal({"2026-04-10 2 5 120000 12000"}, saved)
         Assert.Equal(0, locksLeft)
     End Sub
