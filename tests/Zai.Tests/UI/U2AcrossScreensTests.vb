@@ -133,6 +133,50 @@ Public Class U2AcrossScreensTests
         Assert.Equal({"37 日計表作成", "システムの特徴,処理の流れ,出力帳表サンプル,Ｑ＆Ａ", "表示,会計チェック,登録・訂正", "金曜日", "OK 月の範囲が正しくありません。"}, seen.ToArray())
     End Sub
 
+    ''' <summary>The visible columns of a grid whose header shows no word: "form.grid: column" (none when all are headed).</summary>
+    Private Shared Function Unheaded(screen As Form, gridName As String) As IEnumerable(Of String)
+        Dim view As DataGridView = screen.Controls.Find(gridName, True).Single().Controls.OfType(Of DataGridView)().Single()
+        If view.Columns.Count = 0 Then Return {screen.Name & "." & gridName & ": no columns"}
+        Return view.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible AndAlso c.Width > 2 AndAlso String.IsNullOrWhiteSpace(c.HeaderText)).
+            Select(Function(c) screen.Name & "." & gridName & ": " & c.Index).ToList()
+    End Function
+
+    ''' <summary>
+    ''' Grids head their columns in words: 13-31 branch merge (its list of clients to merge and the client-select dialog of
+    ''' 顧問先追加), 13-41 recovery, 13-51 extraction titles and 13-52 extraction, each opened
+    ''' from its menu button.
+    ''' </summary>
+    <Fact>
+    Public Sub GridsHeadTheirColumnsInWords()
+        Dim missing As New List(Of String)()
+        Dim dialogSeen As Boolean
+        Dim merge As New BMenuJob(Function(f)
+                                      If f.Name <> "frmZaiSpKomonsakiSelect" Then Return False
+                                      dialogSeen = True
+                                      missing.AddRange(Unheaded(f, "shtKomonsakiList"))
+                                      f.Close()
+                                      Return True
+                                  End Function)
+        merge.Run("mnuSpHonshiten", Sub(screen)
+                                        missing.AddRange(Unheaded(screen, "dgdCmmKomonsakiInfo"))
+                                        DirectCast(screen.Controls.Find("btnAdd", True).Single(), Button).PerformClick()
+                                        Application.DoEvents()
+                                    End Sub)
+        For Each job In {Tuple.Create("mnuSpIjyoRestoreShori", {"dgdIjyoRestore"}),
+                         Tuple.Create("mnuSpKaikeiDataHyodaiInput", {"dgdKaikeiDataHyodai"}),
+                         Tuple.Create("mnuSpKaikeiDataChushutsu", {"dgdHyodai", "dgdHyodaiResult"})}
+            Dim opened As New BMenuJob(Function(f) False)
+            opened.Run(job.Item1, Sub(screen)
+                                      For Each grid As String In job.Item2
+                                          missing.AddRange(Unheaded(screen, grid))
+                                      Next
+                                  End Sub)
+            missing.AddRange(opened.Errors.Where(Function(x) x.StartsWith(job.Item1)))
+        Next
+        Assert.True(dialogSeen, String.Join(" | ", merge.Errors.Concat(merge.Messages)))
+        Assert.True(missing.Count = 0, String.Join(Environment.NewLine, missing))
+    End Sub
+
     ''' <summary>02-35 check list previewed for a month with a voucher: the preview window closes by its own button.</summary>
     <Fact>
     Public Sub ThePreviewClosesByItsButton()
