@@ -10,7 +10,8 @@ Imports GrapeCity.Win.ElTabelle.Editors
 ' the debit side's input kind, tax category, billing kind and its name, Key21-Key24 the credit side's, Key26/Key29 the
 ' sides' rates, Key27 the tax amount: the cells it empties where no consumption tax applies) bound to the columns of
 ' C_ZaiTannitsuInfo they show, laid out as the input area below (voucher, debit, credit, amount, summary) and headed
-' with its words.
+' with its words (the marks' columns with the words of its comments: lock, sticky note, fintech link, additional
+' information).
 Partial Public Class frmZaiSwZaimu2Input
 
     ''' <summary>仕訳一覧のテンプレートを3行21列で始めます</summary>
@@ -19,26 +20,26 @@ Partial Public Class frmZaiSwZaimu2Input
         ' column: header, width, then the data field of rows 0, 1 and 2 (a key name in front of "=")
         Dim columns As String()() = {
             New String() {"削", "24", "DeleteKbnName", "KessanKbnName", ""},
-            New String() {"", "16", "Key1=", "", ""},
-            New String() {"", "16", "", "FusenColorKbn", ""},
-            New String() {"", "16", "", "", ""},
+            New String() {"鍵", "20", "Key1=", "", ""},
+            New String() {"付箋", "32", "", "FusenColorKbn", ""},
+            New String() {"連携", "32", "", "", ""},
             New String() {"No.", "44", "DenpyoNumber", "", ""},
             New String() {"月", "24", "DenpyoMonth", "", ""},
             New String() {"日", "24", "DenpyoDay", "", ""},
             New String() {"借方", "44", "KariKamokuCode", "KariHojoCode", "Key12=KariInputKbnName"},
-            New String() {"", "92", "KariKamokuName", "KariHojoName", "Key26=KariZeiritsuKbnName"},
+            New String() {"科目名", "80", "KariKamokuName", "KariHojoName", "Key26=KariZeiritsuKbnName"},
             New String() {"課区", "56", "", "", "Key13=KariKazeiKbnName"},
-            New String() {"請求", "24", "", "", "Key14=KariSeikyuKbn"},
-            New String() {"", "44", "", "", "Key15=KariSeikyuKbnName"},
+            New String() {"請求", "32", "", "", "Key14=KariSeikyuKbn"},
+            New String() {"名称", "44", "", "", "Key15=KariSeikyuKbnName"},
             New String() {"貸方", "44", "KashiKamokuCode", "KashiHojoCode", "Key21=KashiInputKbnName"},
-            New String() {"", "92", "KashiKamokuName", "KashiHojoName", "Key29=KashiZeiritsuKbnName"},
+            New String() {"科目名", "80", "KashiKamokuName", "KashiHojoName", "Key29=KashiZeiritsuKbnName"},
             New String() {"課区", "56", "", "", "Key22=KashiKazeiKbnName"},
-            New String() {"請求", "24", "", "", "Key23=KashiSeikyuKbn"},
+            New String() {"請求", "32", "", "", "Key23=KashiSeikyuKbn"},
             New String() {"金額", "80", "Kingaku", "", "Key24=KashiSeikyuKbnName"},
             New String() {"消費税額", "72", "ShohizeiTorihikiKbn", "", "Key27=ShohizeiKingaku"},
-            New String() {"摘要", "112", "", "", "Tekiyo"},
-            New String() {"", "36", "Key3_3=", "", ""},
-            New String() {"", "16", "", "", "FusenColorKbn"}}
+            New String() {"摘要", "96", "", "", "Tekiyo"},
+            New String() {"付加", "36", "Key3_3=", "", ""},
+            New String() {"付箋", "32", "", "", "FusenColorKbn"}}
         For c As Integer = 0 To columns.Length - 1
             layout.ColumnHeaders(c, 0).Value = columns(c)(0)
             layout.Cells.SetColumnWidth(c, CInt(columns(c)(1)))

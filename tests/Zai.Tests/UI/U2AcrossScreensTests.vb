@@ -143,8 +143,8 @@ Public Class U2AcrossScreensTests
 
     ''' <summary>
     ''' Grids head their columns in words: 13-31 branch merge (its list of clients to merge and the client-select dialog of
-    ''' 顧問先追加), 13-41 recovery, 13-51 extraction titles and 13-52 extraction, each opened
-    ''' from its menu button.
+    ''' 顧問先追加), 13-41 recovery, 13-51 extraction titles, 13-52 extraction and the voucher list of 02-31 journal entry,
+    ''' each opened from its menu button.
     ''' </summary>
     <Fact>
     Public Sub GridsHeadTheirColumnsInWords()
@@ -164,7 +164,8 @@ Public Class U2AcrossScreensTests
                                     End Sub)
         For Each job In {Tuple.Create("mnuSpIjyoRestoreShori", {"dgdIjyoRestore"}),
                          Tuple.Create("mnuSpKaikeiDataHyodaiInput", {"dgdKaikeiDataHyodai"}),
-                         Tuple.Create("mnuSpKaikeiDataChushutsu", {"dgdHyodai", "dgdHyodaiResult"})}
+                         Tuple.Create("mnuSpKaikeiDataChushutsu", {"dgdHyodai", "dgdHyodaiResult"}),
+                         Tuple.Create("mnuSwShiwakeInput", {"dgdShiwakeDenpyo"})}
             Dim opened As New BMenuJob(Function(f) False)
             opened.Run(job.Item1, Sub(screen)
                                       For Each grid As String In job.Item2
