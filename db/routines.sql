@@ -3225,8 +3225,11 @@ GO
 -- (M_ZaiShiwakeDenpyo): a voucher with a SerialNumber replaces that journal row, a new one gets the client's next serial
 -- numbers in entry order; the entry rows and their notes and history (T_ZaiFusenTemp, T_ZaiHistoryTemp) are removed. The
 -- result (the table SerialNumberData) lists the JimushoID, NaibuID and SerialNumber of every voucher written (083
--- frmZaiSwShiwakeInputBase.8.vb reads the three). @HojinKojinKbn and @ProcessKbn are
--- taken and not used.
+-- frmZaiSwShiwakeInputBase.8.vb reads the three). The client's last processed month (M_ZaiBasicInfo.SaishuShoriTsukiToki,
+-- SaishuShoriTsukiYokuki, which the menu, the month dialogs and 02-38's upper bound read) becomes the month of its latest
+-- voucher, as 031 ZaiTransferLogic records it at the year's transfer: that month of the year, or 13 and the month of the
+-- next year for a voucher after the year's end (019 frmZaiSpTsukiShitei reads 13 with a next-year month so). @HojinKojinKbn
+-- and @ProcessKbn are taken and not used.
 CREATE PROCEDURE UP_ZaiSwShiwakeWriteKariDBToHonDB
     @JimushoID nvarchar(20),
     @NaibuID int,
@@ -3252,6 +3255,18 @@ SELECT T.JimushoID, T.NaibuID, R.SerialNumber, T.DeleteKbn, T.KessanKbn, T.Naibu
 DELETE FROM T_ZaiFusenTemp WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND DenpyoKanriNumber IN (SELECT R.DenpyoKanriNumber FROM #Restore AS R);
 DELETE FROM T_ZaiHistoryTemp WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND DenpyoKanriNumber IN (SELECT R.DenpyoKanriNumber FROM #Restore AS R);
 DELETE FROM T_ZaiShiwakeDenpyoTemp WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND DenpyoKanriNumber IN (SELECT R.DenpyoKanriNumber FROM #Restore AS R);
+UPDATE M_ZaiBasicInfo
+   SET SaishuShoriTsukiToki = ISNULL((SELECT CASE WHEN T.KiKbn = 0 THEN 13 ELSE T.Tsuki END
+                                        FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, 1) AS T
+                                       WHERE T.Tsukisu <> 13
+                                         AND (SELECT MAX(CAST(D.DenpyoDate AS datetime)) FROM M_ZaiShiwakeDenpyo AS D
+                                               WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0) BETWEEN T.KikanFrom AND T.KikanTo), 0),
+       SaishuShoriTsukiYokuki = ISNULL((SELECT T.Tsuki
+                                          FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, 1) AS T
+                                         WHERE T.KiKbn = 0
+                                           AND (SELECT MAX(CAST(D.DenpyoDate AS datetime)) FROM M_ZaiShiwakeDenpyo AS D
+                                                 WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0) BETWEEN T.KikanFrom AND T.KikanTo), 0)
+ WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID;
 SELECT @JimushoID AS JimushoID, @NaibuID AS NaibuID, R.SerialNumber FROM #Restore AS R ORDER BY R.SerialNumber;
 DROP TABLE #Restore;
 GO

@@ -236,6 +236,49 @@ Public Class M2SwJournalScreensTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' 02-38 after a voucher typed in 02-31 (No. 89, 5/12, 普通預金 131 to 売上高 511, 5,000, with May chosen) and saved as
+    ''' the journal closes: its month dialog shows May as the last processed month, takes 5 to 5, and the inventory screen
+    ''' opens on May to May.
+    ''' </summary>
+    <Fact>
+    Public Sub TheInventoryMonthsReachTheLastVoucherEntered()
+        Dim last As String = Nothing, months As String = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiSwJidoTanaoroshiTsukiShitei" Then Return False
+                                    last = Field(Of Control)(f, "lblSaishuShoriTsuki").Text
+                                    TypeInto(Field(Of Control)(Field(Of Control)(f, "uclFromShoriTsuki"), "txtTsukiAppoint"), "5")
+                                    TypeInto(Field(Of Control)(Field(Of Control)(f, "uclToShoriTsuki"), "txtTsukiAppoint"), "5")
+                                    Field(Of Control)(f, "btnOK").Focus()
+                                    Application.DoEvents()
+                                    Field(Of Button)(f, "btnOK").PerformClick()
+                                    Return True
+                                End Function)
+        Try
+            ' A client with no month processed yet (the seed's), as the test finds it.
+            ClientSettings.Run(JournalStyle.Concat({New Object() {"M_ZaiBasicInfo", "SaishuShoriTsukiToki", 0}}).ToArray(),
+                               Sub() job.Run("mnuSwShiwakeInput", Sub(journal)
+                                   ClickMay(journal)
+                                   For Each typed In {({"txtDenpyoNumber", "89"}), ({"txtDenpyoDateMonth", "5"}), ({"txtDenpyoDateDay", "12"}),
+                                                      ({"uclKariKamokuCode", "131"}), ({"uclKashiKamokuCode", "511"}), ({"txtKingaku", "5000"})}
+                                       TypeInto(Field(Of Control)(journal, typed(0)), typed(1))
+                                   Next
+                                   Field(Of Control)(journal, "uclTekiyo").Focus()
+                                   Application.DoEvents()
+                                   BMenuJob.Press(journal, 10)
+                                   journal.Close()
+                                   Application.DoEvents()
+                                   Dim inventory As Form = job.Open("mnuSwJidoTanaoroshiKeisan")
+                                   If inventory IsNot Nothing Then months = Field(Of Control)(inventory, "txtFromMonth").Text & "-" & Field(Of Control)(inventory, "txtToMonth").Text
+                               End Sub))
+        Finally
+            Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND DenpyoNumber = 89 AND Kingaku = 5000")
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+        Assert.Equal("5", last)
+        Assert.Equal("5-5", months)
+    End Sub
+
     ''' <summary>The cash book's May (the month selector's second month) and book 111 (taken when the box is left).</summary>
     Private Shared Sub ChooseCashBook(book As Form)
         ClickMay(book)
