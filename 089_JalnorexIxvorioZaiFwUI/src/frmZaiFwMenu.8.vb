@@ -617,7 +617,8 @@ Partial Public Class frmZaiFwMenu
     ''' <returns>該当データあり(Ture)</returns>
     Private Function CheckMenuCloseDisplay() As Boolean
         For Each frm As Form In Application.OpenForms
-            If frm Is Me OrElse Not frm.GetType().IsSubclassOf(GetType(FormBase)) OrElse frm Is Me Then
+            ' Mono keeps a screen closed in its own Load (13-33 cancelled) in OpenForms, disposed: it is no open screen.
+            If frm Is Me OrElse frm.IsDisposed OrElse Not frm.GetType().IsSubclassOf(GetType(FormBase)) OrElse frm Is Me Then
                 Continue For
             End If
 

@@ -46,4 +46,23 @@ Public Class StartTests
                      End Sub)
     End Sub
 
+    ''' <summary>
+    ''' The menu's 終了 ends the program (the menu closes, so Application.Run returns) after a screen that closed itself in
+    ''' its Load: 13-33 journal list with its month dialog cancelled.
+    ''' </summary>
+    <Fact>
+    Public Sub TheMenusEndClosesItAfterAScreenCancelledInItsLoad()
+        Dim left As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuSwNikkeiHyo", Sub(screen)
+                                      screen.Close()
+                                      Application.DoEvents()
+                                      job.Open("mnuSpShiwakeList")
+                                      Dim menu As frmZaiFwMenu = Application.OpenForms.OfType(Of frmZaiFwMenu)().Single()
+                                      BMenuJob.Press(menu, 12)
+                                      If Not menu.IsDisposed Then left = String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.Name))
+                                  End Sub)
+        Assert.True(left Is Nothing, "the menu only hid itself; open forms: " & left)
+    End Sub
+
 End Class
