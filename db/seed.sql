@@ -458,6 +458,10 @@ INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, 
 -- 083 frmZaiSwSuitochoInput, 084 ZaiSwShisanhyoKanjoShukeiLogic read "RangeGenkin")
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeGenkin', N'11', N'0', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeYokin', N'12', N'0', N'zai01', N'2026-04-01');
+-- the cash-and-deposits block of the closing statements (032 ZaiKsCreateChukanKessanBusinessLogic.ProcSosai drops the
+-- balance-sheet lines under its element other than the cash and deposit lines; with no such element every balance-sheet
+-- line fell under it): the seeded cash account's element, the plainest block (the deposits' '12' shares no longer head)
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeGenkinYokin', N'11', N'0', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeSuitochoEigyoSaiken', N'13', N'0', N'zai01', N'2026-04-01');
 -- trade receivables as the trend and business-condition workbooks list them (032 ZaiKsTaishakuSonekiSuiihyoOutputCreateLogic, ZaiKsKeieiJotaiBunsekiOutputCreateLogic read "RangeEigyoSaiken")
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeEigyoSaiken', N'13', N'0', N'zai01', N'2026-04-01');
@@ -1440,6 +1444,34 @@ SELECT JimushoID, NaibuID, 1, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn,
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT JimushoID, NaibuID, 1, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime
   FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 5 AND HyoKbn <> 3;
+-- the lines of the closing statements in report form (report number 8, which 032 ZaiKsCreateChukanKessanBusinessLogic
+-- reads for paper kinds "2"/"3", and always for the XBRL and CSV statements: tables HyoKbn 1-3 balance sheet, 4 income
+-- statement): the lines of report 5 above, its profit-and-loss table as table 4
+INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+SELECT JimushoID, NaibuID, 8, CASE HyoKbn WHEN 3 THEN 4 ELSE HyoKbn END, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime
+  FROM M_ZaiChohyoOrder WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 5;
+INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+SELECT JimushoID, NaibuID, 8, CASE HyoKbn WHEN 3 THEN 4 ELSE HyoKbn END, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime
+  FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 5;
+-- the e-Tax accounts of the CSV closing statements (M_ZaiEtaxKanjoKamoku, 032 ZaiKsCSVKessanshoBusinessLogic and 006
+-- frmZaiKsCSVKessanshoMappingInput): the plainest list for industry 10 (一般商工業, the mapping screen's combo), the
+-- balance sheet's categories A.., the income statement's D.., each headed by its InputNumber 0 row (the screen's tree root);
+-- and their standard mapping (M_ZaiEtaxKanjoKamokuMappingGenpon, KamokuTaikeiID -1: every account system, as its DAC reads)
+-- for the lines report 8 gives the seeded client: the assets heading and total (element 71), 売掛金 (13), 売上高 (0); the
+-- output writes no statement while a line has no e-Tax account (Zai_Err_CSVKessanNotOutputToNoMapping)
+INSERT INTO M_ZaiEtaxKanjoKamoku (JimushoID, Industry, Category, Code, InputNumber, KamokuName, Depth, IsTitle, IsTotal, IsAbstract, RepeatSetKbn, ChukiContentCode, ElementName, IsDisable, SheetKbn, LastUpdateUserID, LastUpdateTime) VALUES 
+       (N'0001', N'10', N'A00', N'000', 0, N'貸借対照表', 0, 1, 0, 1, 0, N'', N'貸借対照表', 0, N'BS', N'zai01', N'2026-04-01'),
+       (N'0001', N'10', N'A01', N'010', 1, N'資産の部', 1, 1, 0, 0, 0, N'', N'資産の部', 0, N'BS', N'zai01', N'2026-04-01'),
+       (N'0001', N'10', N'A01', N'020', 2, N'受取手形', 2, 0, 0, 0, 0, N'', N'受取手形', 0, N'BS', N'zai01', N'2026-04-01'),
+       (N'0001', N'10', N'A01', N'030', 3, N'売掛金', 2, 0, 0, 0, 0, N'', N'売掛金', 0, N'BS', N'zai01', N'2026-04-01'),
+       (N'0001', N'10', N'A01', N'900', 4, N'資産合計', 1, 0, 1, 0, 0, N'', N'資産合計', 0, N'BS', N'zai01', N'2026-04-01'),
+       (N'0001', N'10', N'D00', N'000', 0, N'損益計算書', 0, 1, 0, 1, 0, N'', N'損益計算書', 0, N'PL', N'zai01', N'2026-04-01'),
+       (N'0001', N'10', N'D01', N'010', 1, N'売上高', 1, 0, 0, 0, 0, N'', N'売上高', 0, N'PL', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiEtaxKanjoKamokuMappingGenpon (JimushoID, NaibuID, KamokuTaikeiID, YosoKbn, IsTitle, Industry, Category, Code, LastUpdateUserID, LastUpdateTime) VALUES 
+       (N'0001', NULL, -1, N'71', 1, N'10', N'A01', N'010', N'zai01', N'2026-04-01'),
+       (N'0001', NULL, -1, N'13', 0, N'10', N'A01', N'030', N'zai01', N'2026-04-01'),
+       (N'0001', NULL, -1, N'71', 0, N'10', N'A01', N'900', N'zai01', N'2026-04-01'),
+       (N'0001', NULL, -1, N'0', 0, N'10', N'D01', N'010', N'zai01', N'2026-04-01');
 -- The sign each account and total account carries into its total (TotalSeifuKbn / SeifuKbn): the code reads 'P' (plus) or
 -- 'M' (minus), as the detailed-output settings write it (019 frmZaiSpShosaiSettei.3.vb:186); the seeded ones all add.
 UPDATE M_ZaiKanjoKamoku SET TotalSeifuKbn = N'P' WHERE JimushoID = N'0001' AND NaibuID = 1;

@@ -245,7 +245,7 @@ Partial Public Class ZaiKsCreateChukanKessanBusinessLogic
             End If
 
             ' 固定資産システム科目に対してレコードカウントが0より多いか？
-            If kamokuData.M_ZaiKanjoKamoku.Select(String.Format(KoteishisanKashidaoreFilter, resultRow.YosoKbn)).Length > 0 Then
+            If kamokuData IsNot Nothing AndAlso kamokuData.M_ZaiKanjoKamoku.Select(String.Format(KoteishisanKashidaoreFilter, resultRow.YosoKbn)).Length > 0 Then
                 ' 貸方金額に同額がある場合、貸方金額と内訳明細の金額をクリア. 
                 If (resultRow.ZandakaL = resultRow.ZandakaC Or resultRow.ZandakaL = resultRow.ZandakaR) And
                     Not resultRow.ZandakaL = 0 Then

@@ -1,0 +1,61 @@
+Imports System.IO
+Imports Jalnorex.Ixvorio.Zai.Fw.UI
+
+''' <summary>
+''' The CSV closing-statement jobs of 006 (089 opens frmZaiKsCSVKessanshoCommon in mode "0" output, "1" preview; the
+''' mapping screen frmZaiKsCSVKessanshoMappingInput by its FormID), behind their VerR04 option licence (opened as the menu
+''' opens them once it is granted). The client's closing statements stand as their conditions dialog leaves them (year-end,
+''' 12 months) with the test's May voucher (売掛金 80,000 to 売上高); the balance sheet then doesn't balance (its net assets
+''' hold no profit line), which the user goes on past. Output writes HOT010_3.0_&lt;name&gt;_&lt;era year&gt;年度.csv in the
+''' client's 財務分析 export folder, each line with its e-Tax account (the seeded standard mapping); preview shows that
+''' file. The voucher, the statement's state and the file are put back at the end.
+''' </summary>
+<Collection("Database")>
+Public Class KKsCSVKessanshoJobTests
+
+    Private Const SerialNumber As Integer = 99273
+
+    <Fact>
+    Public Sub OutputWritesTheClientsStatement()
+        Dim written As String = Nothing
+        Dim job As BMenuJob = Run(Sub(j, file) written = If(IO.File.Exists(file), IO.File.ReadAllText(file, Text.Encoding.GetEncoding("shift_jis")), Nothing))
+        Assert.Empty(job.Errors)
+        Assert.Contains("OK CSV形式決算書データを作成しました。", job.Messages)
+        Assert.NotNull(written)
+        Assert.Contains("B,サンプル商事株式会社,,," & vbCrLf & "C1,2026-04-01,,," & vbCrLf & "C2,2027-03-31,,,", written)
+        Assert.Contains("売掛金,80000,1,3,10A01030", written)
+        Assert.Contains("売上高,80000,1,2,10D01010", written)
+    End Sub
+
+    <Fact>
+    Public Sub PreviewShowsTheWrittenStatement()
+        Dim shown As String() = Nothing
+        Dim job As BMenuJob = Run(Sub(j, file) shown = Printed.Reports("ZaiKsCSVKessanshoOutputEdit", Sub() j.OpenBehindCheck("mnuKsCSVKessanshoPreview")))
+        Assert.Empty(job.Errors)
+        Assert.Equal(1, shown.Length)
+        Assert.Contains("売掛金", shown(0))
+        Assert.Contains("80,000", shown(0))
+    End Sub
+
+    ''' <summary>Writes the statement (mnuKsCSVKessanshoOutput), then hands the job and the file's path to the work.</summary>
+    Private Shared Function Run(ByVal work As Action(Of BMenuJob, String)) As BMenuJob
+        Dim job As New BMenuJob(Function(f) False)
+        Dim file As String = Nothing
+        Try
+            Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 3, 80000, 5, 80000, 80000)",
+                    SerialNumber, New Date(2026, 5, 20))
+            Db.Exec("UPDATE M_ZaiKessansho SET KessanKbn = 0, FromOutputTsukisu = 12 WHERE JimushoID = '0001' AND NaibuID = 1")
+            job.Run("mnuKsCSVKessanshoOutput", Sub(screen) work(job, file), Sub()
+                                                                              Dim menu = Application.OpenForms.OfType(Of frmZaiFwMenu)().Single()
+                                                                              file = Path.Combine(New Jalnorex.Ixvorio.Framework.UI.ServiceGateway.FwkFolderSettingLogicGW().GetFolderPath(menu.UserContext, "ExportFolderPath"),
+                                                                                                  "1001", "財務分析", "HOT010_3.0_" & menu.UserContext.Komonsaki.Name & "_令和8年度.csv")
+                                                                          End Sub, behindCheck:=True)
+        Finally
+            Db.Exec("UPDATE M_ZaiKessansho SET KessanKbn = NULL, FromOutputTsukisu = NULL WHERE JimushoID = '0001' AND NaibuID = 1")
+            Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber)
+            If file IsNot Nothing AndAlso IO.File.Exists(file) Then IO.File.Delete(file)
+        End Try
+        Return job
+    End Function
+
+End Class
