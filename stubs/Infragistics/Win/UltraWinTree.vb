@@ -1,4 +1,4 @@
-' Stand-in for the Infragistics tree, tab and tool-tip types, written for this project from the
+﻿' Stand-in for the Infragistics tree, tab and tool-tip types, written for this project from the
 ' way its files call them (not the vendor's code). The tree derives from the Windows Forms TreeView
 ' (the tab control is in UltraWinTabControl.vb); the tool-tip manager uses a Windows Forms ToolTip.
 Namespace Infragistics.Win.UltraWinTree
@@ -21,7 +21,16 @@ Namespace Infragistics.Win.UltraWinTree
     Public Class Override
         Public Property SelectionType As SelectType
         Public Property NodeStyle As NodeStyle
+        ''' <summary>Look of a node (made on first use, as a node's own override is written to)</summary>
         Public Property NodeAppearance As Infragistics.Win.Appearance
+            Get
+                If m_NodeAppearance Is Nothing Then m_NodeAppearance = New Infragistics.Win.Appearance()
+                Return m_NodeAppearance
+            End Get
+            Set(value As Infragistics.Win.Appearance)
+                m_NodeAppearance = value
+            End Set
+        End Property
         Public Property ActiveNodeAppearance As Infragistics.Win.Appearance
         Public Property SelectedNodeAppearance As Infragistics.Win.Appearance
         Private m_NodeAppearance As Infragistics.Win.Appearance
@@ -67,7 +76,7 @@ Namespace Infragistics.Win.UltraWinTree
     ''' UltraTreeNode. It converts to the Windows Forms TreeNodeCollection it wraps.
     ''' </summary>
     Public Class TreeNodesCollection
-        Implements System.Collections.IEnumerable
+        Implements System.Collections.ICollection
 
         Private ReadOnly m_Nodes As System.Windows.Forms.TreeNodeCollection
 
@@ -75,9 +84,26 @@ Namespace Infragistics.Win.UltraWinTree
             m_Nodes = nodes
         End Sub
 
-        Public ReadOnly Property Count As Integer
+        Public ReadOnly Property Count As Integer Implements System.Collections.ICollection.Count
             Get
                 Return m_Nodes.Count
+            End Get
+        End Property
+
+        ''' <summary>Copies the nodes into an array (New ArrayList(nodes) reads them so)</summary>
+        Public Sub CopyTo(ByVal array As Array, ByVal index As Integer) Implements System.Collections.ICollection.CopyTo
+            DirectCast(m_Nodes, System.Collections.ICollection).CopyTo(array, index)
+        End Sub
+
+        Public ReadOnly Property IsSynchronized As Boolean Implements System.Collections.ICollection.IsSynchronized
+            Get
+                Return False
+            End Get
+        End Property
+
+        Public ReadOnly Property SyncRoot As Object Implements System.Collections.ICollection.SyncRoot
+            Get
+                Return m_Nodes
             End Get
         End Property
 

@@ -1,4 +1,5 @@
 Imports System.IO
+Imports Jalnorex.Ixvorio.Framework.UI
 Imports Jalnorex.Ixvorio.Zai.Fw.UI
 
 ''' <summary>
@@ -8,7 +9,8 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' 12 months) with the test's May voucher (売掛金 80,000 to 売上高); the balance sheet then doesn't balance (its net assets
 ''' hold no profit line), which the user goes on past. Output writes HOT010_3.0_&lt;name&gt;_&lt;era year&gt;年度.csv in the
 ''' client's 財務分析 export folder, each line with its e-Tax account (the seeded standard mapping); preview shows that
-''' file. The voucher, the statement's state and the file are put back at the end.
+''' file; the mapping screen keeps the e-Tax account the user types for a line. The voucher, the statement's state, the
+''' mapping and the file are put back at the end.
 ''' </summary>
 <Collection("Database")>
 Public Class KKsCSVKessanshoJobTests
@@ -18,7 +20,7 @@ Public Class KKsCSVKessanshoJobTests
     <Fact>
     Public Sub OutputWritesTheClientsStatement()
         Dim written As String = Nothing
-        Dim job As BMenuJob = Run(Sub(j, file) written = If(IO.File.Exists(file), IO.File.ReadAllText(file, Text.Encoding.GetEncoding("shift_jis")), Nothing))
+        Dim job As BMenuJob = Output(Sub(j, file) written = If(IO.File.Exists(file), IO.File.ReadAllText(file, Text.Encoding.GetEncoding("shift_jis")), Nothing))
         Assert.Empty(job.Errors)
         Assert.Contains("OK CSV形式決算書データを作成しました。", job.Messages)
         Assert.NotNull(written)
@@ -30,32 +32,79 @@ Public Class KKsCSVKessanshoJobTests
     <Fact>
     Public Sub PreviewShowsTheWrittenStatement()
         Dim shown As String() = Nothing
-        Dim job As BMenuJob = Run(Sub(j, file) shown = Printed.Reports("ZaiKsCSVKessanshoOutputEdit", Sub() j.OpenBehindCheck("mnuKsCSVKessanshoPreview")))
+        Dim job As BMenuJob = Output(Sub(j, file) shown = Printed.Reports("ZaiKsCSVKessanshoOutputEdit", Sub() j.OpenBehindCheck("mnuKsCSVKessanshoPreview")))
         Assert.Empty(job.Errors)
         Assert.Equal(1, shown.Length)
-        Assert.Contains("売掛金", shown(0))
+        Assert.Contains("KamokuName02:   売掛金", shown(0))
         Assert.Contains("80,000", shown(0))
     End Sub
 
+    ''' <summary>
+    ''' The screen offers e-Tax industries for the account systems 0, 2 and 4 (its Load picks 10, 28, 11); the client takes
+    ''' system 0 (10 一般商工業) for the run. The user types input number 2 (受取手形) on the line 売掛金 and closes (F12),
+    ''' which saves; opened again, the line shows 受取手形.
+    ''' </summary>
+    <Fact>
+    Public Sub MappingIsSavedAndShownAgain()
+        Dim shown As String = Nothing
+        Dim first As New BMenuJob(Function(f) False)
+        Dim again As New BMenuJob(Function(f) False)
+        Prepared(Sub()
+                     Dim taikei As Object = Db.Scalar("SELECT KamokuTaikeiID FROM M_ZaiBasicInfo WHERE JimushoID = '0001' AND NaibuID = 1")
+                     Try
+                         Db.Exec("UPDATE M_ZaiBasicInfo SET KamokuTaikeiID = 0 WHERE JimushoID = '0001' AND NaibuID = 1")
+                         first.Run("mnuKsCSVKessanshoMappingInput", Sub(screen)
+                                                                       Dim sheet = DirectCast(screen.Controls.Find("shtTaishaku", True).Single(), JalnorexSheetEx)
+                                                                       Dim row As Integer = Enumerable.Range(0, sheet.MaxRows).First(Function(r) sheet(1, r).Text = "売掛金")
+                                                                       sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(5, row)
+                                                                       sheet.EditState = True
+                                                                       sheet.Controls.OfType(Of DataGridView)().Single().EditingControl.Text = "2"
+                                                                       sheet.EditState = False
+                                                                       Application.DoEvents()
+                                                                       BMenuJob.Press(screen, 12)
+                                                                   End Sub, behindCheck:=True)
+                         again.Run("mnuKsCSVKessanshoMappingInput", Sub(screen)
+                                                                       Dim sheet = DirectCast(screen.Controls.Find("shtTaishaku", True).Single(), JalnorexSheetEx)
+                                                                       Dim row As Integer = Enumerable.Range(0, sheet.MaxRows).First(Function(r) sheet(1, r).Text = "売掛金")
+                                                                       shown = sheet(3, row).Text & " " & sheet(4, row).Text & " " & sheet(5, row).Text
+                                                                   End Sub, behindCheck:=True)
+                     Finally
+                         Db.Exec("UPDATE M_ZaiBasicInfo SET KamokuTaikeiID = @p0 WHERE JimushoID = '0001' AND NaibuID = 1", taikei)
+                     End Try
+                 End Sub)
+        Assert.Empty(first.Errors)
+        Assert.Empty(again.Errors)
+        Assert.Equal("受取手形 10 002", shown)
+    End Sub
+
     ''' <summary>Writes the statement (mnuKsCSVKessanshoOutput), then hands the job and the file's path to the work.</summary>
-    Private Shared Function Run(ByVal work As Action(Of BMenuJob, String)) As BMenuJob
+    Private Shared Function Output(ByVal work As Action(Of BMenuJob, String)) As BMenuJob
         Dim job As New BMenuJob(Function(f) False)
         Dim file As String = Nothing
         Try
-            Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 3, 80000, 5, 80000, 80000)",
-                    SerialNumber, New Date(2026, 5, 20))
-            Db.Exec("UPDATE M_ZaiKessansho SET KessanKbn = 0, FromOutputTsukisu = 12 WHERE JimushoID = '0001' AND NaibuID = 1")
-            job.Run("mnuKsCSVKessanshoOutput", Sub(screen) work(job, file), Sub()
-                                                                              Dim menu = Application.OpenForms.OfType(Of frmZaiFwMenu)().Single()
-                                                                              file = Path.Combine(New Jalnorex.Ixvorio.Framework.UI.ServiceGateway.FwkFolderSettingLogicGW().GetFolderPath(menu.UserContext, "ExportFolderPath"),
-                                                                                                  "1001", "財務分析", "HOT010_3.0_" & menu.UserContext.Komonsaki.Name & "_令和8年度.csv")
-                                                                          End Sub, behindCheck:=True)
+            Prepared(Sub() job.Run("mnuKsCSVKessanshoOutput", Sub(screen) work(job, file), Sub()
+                                                                                              Dim menu = Application.OpenForms.OfType(Of frmZaiFwMenu)().Single()
+                                                                                              file = Path.Combine(New ServiceGateway.FwkFolderSettingLogicGW().GetFolderPath(menu.UserContext, "ExportFolderPath"),
+                                                                                                                  "1001", "財務分析", "HOT010_3.0_" & menu.UserContext.Komonsaki.Name & "_令和8年度.csv")
+                                                                                          End Sub, behindCheck:=True))
         Finally
-            Db.Exec("UPDATE M_ZaiKessansho SET KessanKbn = NULL, FromOutputTsukisu = NULL WHERE JimushoID = '0001' AND NaibuID = 1")
-            Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber)
             If file IsNot Nothing AndAlso IO.File.Exists(file) Then IO.File.Delete(file)
         End Try
         Return job
     End Function
+
+    ''' <summary>Runs the work on the closing statements as they stand after the conditions dialog, with the test's voucher.</summary>
+    Private Shared Sub Prepared(ByVal work As Action)
+        Try
+            Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 3, 80000, 5, 80000, 80000)",
+                    SerialNumber, New Date(2026, 5, 20))
+            Db.Exec("UPDATE M_ZaiKessansho SET KessanKbn = 0, FromOutputTsukisu = 12 WHERE JimushoID = '0001' AND NaibuID = 1")
+            work()
+        Finally
+            Db.Exec("UPDATE M_ZaiKessansho SET KessanKbn = NULL, FromOutputTsukisu = NULL WHERE JimushoID = '0001' AND NaibuID = 1")
+            Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber)
+            Db.Exec("DELETE FROM M_ZaiEtaxKanjoKamokuMapping WHERE JimushoID = '0001' AND NaibuID = 1")
+        End Try
+    End Sub
 
 End Class

@@ -2,8 +2,8 @@ Imports System.IO
 Imports Jalnorex.Ixvorio.Framework.UI.ServiceGateway
 
 ''' <summary>
-''' The XBRL closing-statement jobs of 006 (089 opens frmZaiKsTsudoiRenkeiXBRLOutput in mode "0" output, "2" citation
-''' settings), behind their Ver27 option licence (opened as the menu opens them once it is granted). Output: the XBRL
+''' The XBRL closing-statement jobs of 006 (089 opens frmZaiKsTsudoiRenkeiXBRLOutput in mode "0" output, "1" preview, "2"
+''' citation settings), behind their Ver27 option licence (opened as the menu opens them once it is granted). Output: the XBRL
 ''' module of the closing-statement program (stubs/XBRL) writes the client's XBRL.XML, which the screen merges into the
 ''' original statement file and saves as RHO0010_&lt;client ID&gt;_&lt;name&gt;.XTX in the client's 財務分析 export folder:
 ''' with the test's May voucher, 売掛金 shows its debit of 80,000. Citation settings: the module's mapping dialog opens
@@ -49,6 +49,18 @@ Public Class KKsXBRLJobTests
         Assert.Empty(job.Errors)
         Assert.Equal("XBRL引用設定", shown)
         Assert.Empty(Application.OpenForms.OfType(Of Jalnorex.Ixvorio.XBRL.UI.frmZaiXBRLMapping)())
+    End Sub
+
+    ''' <summary>
+    ''' Preview ("1") first asks for Excel's COM class by its ProgID, which Mono can't activate ("Unmanaged activation"): the
+    ''' screen says its preview failed.
+    ''' </summary>
+    <Fact>
+    Public Sub PreviewSaysItFailedWithoutExcel()
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuKsXBRLPreview", Sub(screen) Application.DoEvents(), behindCheck:=True)
+        Assert.Empty(job.Errors)
+        Assert.Contains(job.Messages, Function(m) m.StartsWith("OK XBRL決算書プレビュー処理に失敗しました。") AndAlso m.Contains("Unmanaged activation"))
     End Sub
 
 End Class
