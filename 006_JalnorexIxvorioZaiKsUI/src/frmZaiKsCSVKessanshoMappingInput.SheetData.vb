@@ -7,7 +7,7 @@ Partial Public Class frmZaiKsCSVKessanshoMappingInput
 
     ''' <summary>対応付けシートを6列で始めます</summary>
     Protected Overrides Sub OnLoad(ByVal e As EventArgs)
-        Dim widths() As Integer = {60, 260, 110, 260, 50, 70}
+        Dim widths() As Integer = {45, 150, 90, 150, 40, 45}
         For Each sheet As Framework.UI.JalnorexSheetEx In {shtTaishaku, shtSoneki, shtSeizo, shtKabunushi, shtChuki}
             Dim captions() As String = {"コード", "科目名", If(sheet Is shtChuki, "内容", "金額"), "e-Tax勘定科目", "業種", "番号"}
             sheet.MaxColumns = captions.Length

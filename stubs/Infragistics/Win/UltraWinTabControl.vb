@@ -350,6 +350,13 @@ Namespace Infragistics.Win.UltraWinTabControl
             Return New Rectangle(r.Left, r.Top + m_Header.Height, r.Width, Math.Max(0, r.Height - m_Header.Height))
         End Function
 
+        ''' <summary>Brings the shared controls onto the selected page once the control shows (a designer may have put
+        ''' them on its shared-controls page after naming them shared)</summary>
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            PlaceSharedControls()
+        End Sub
+
         Protected Overrides Sub OnLayout(levent As LayoutEventArgs)
             MyBase.OnLayout(levent)
             If m_SelectedTab IsNot Nothing AndAlso m_SelectedTab.TabPage IsNot Nothing Then m_SelectedTab.TabPage.Bounds = PageArea()
