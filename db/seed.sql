@@ -1440,6 +1440,10 @@ SELECT JimushoID, NaibuID, 1, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn,
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT JimushoID, NaibuID, 1, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime
   FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 5 AND HyoKbn <> 3;
+-- The report names of the office (M_ZaiChohyoName), listed by 13-61 詳細出力設定 (019 frmZaiSpShosaiOutputSetteiInput) with
+-- its 設定 button per report: the two reports the seed lays out above, 1 the statements and 5 the trial balance
+INSERT INTO M_ZaiChohyoName (JimushoID, ChohyoNumber, ChohyoName, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'決算書', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiChohyoName (JimushoID, ChohyoNumber, ChohyoName, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 5, N'試算表', N'zai01', N'2026-04-01');
 -- The sign each account and total account carries into its total (TotalSeifuKbn / SeifuKbn): the code reads 'P' (plus) or
 -- 'M' (minus), as the detailed-output settings write it (019 frmZaiSpShosaiSettei.3.vb:186); the seeded ones all add.
 UPDATE M_ZaiKanjoKamoku SET TotalSeifuKbn = N'P' WHERE JimushoID = N'0001' AND NaibuID = 1;
