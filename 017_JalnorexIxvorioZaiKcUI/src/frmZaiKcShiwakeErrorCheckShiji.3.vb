@@ -48,7 +48,7 @@ Partial Public Class frmZaiKcShiwakeErrorCheckShiji
             If e.Key = CType(3, ExitKeys) Then
                 Dim intKikbn As Integer
                 If optOutputKbn0.Checked = True Then
-                    intKikbn = ZaiFwConst.KiKbn.Kessan
+                    intKikbn = ZaiFwConst.KiKbn.Kitou
                 ElseIf optOutputKbn1.Checked = True Then
                     intKikbn = ZaiFwConst.KiKbn.Kincho
                 Else
@@ -264,7 +264,7 @@ Partial Public Class frmZaiKcShiwakeErrorCheckShiji
                 ReleaseExclusion()
 
                 '期区分
-                If m_CheckShijiHolder.kikbn = ZaiFwConst.KiKbn.Kessan Then
+                If m_CheckShijiHolder.kikbn = ZaiFwConst.KiKbn.Kitou Then
                     optOutputKbn0.Checked = True
                 ElseIf m_CheckShijiHolder.kikbn = ZaiFwConst.KiKbn.Kincho Then
                     optOutputKbn1.Checked = True
@@ -312,13 +312,13 @@ Partial Public Class frmZaiKcShiwakeErrorCheckShiji
 
 
             ElseIf m_CheckShijiHolder Is Nothing Then
-                ' With no holder, defaults are set only when called from the menu: Kessan is
+                ' With no holder, defaults are set only when called from the menu: 当期 (Kitou) is
                 ' selected and both months are cleared.
                 If isMenu Then
                     '出力区分
                     uclOutputKbn.Enabled = True
                     optOutputKbn0.Checked = True
-                    m_Kikbn = ZaiFwConst.KiKbn.Kessan
+                    m_Kikbn = ZaiFwConst.KiKbn.Kitou
                     '月(自)
                     txtFromCheckKikanMonth.Text = ""
                     '月(至)
@@ -439,8 +439,8 @@ Partial Public Class frmZaiKcShiwakeErrorCheckShiji
             Dim logic As New Jalnorex.Ixvorio.Zai.Fw.UI.ServiceGateway.ZaiFwTsukisuCalcLogicGW()
 
             'チェック期間(自)の年月日取得
-            If m_CheckShijiHolder.kikbn = ZaiFwConst.KiKbn.Kessan Then
-                dtmNengappi = logic.GetTsukiFromDate(Me.UserContext, ZaiFwConst.KiKbn.Kessan, m_CheckShijiHolder.OutputMonthFrom)
+            If m_CheckShijiHolder.kikbn = ZaiFwConst.KiKbn.Kitou Then
+                dtmNengappi = logic.GetTsukiFromDate(Me.UserContext, ZaiFwConst.KiKbn.Kitou, m_CheckShijiHolder.OutputMonthFrom)
             ElseIf m_CheckShijiHolder.kikbn = ZaiFwConst.KiKbn.Kincho Then
                 dtmNengappi = logic.GetTsukiFromDate(Me.UserContext, ZaiFwConst.KiKbn.Kincho, m_CheckShijiHolder.OutputMonthFrom)
             Else
@@ -470,13 +470,13 @@ Partial Public Class frmZaiKcShiwakeErrorCheckShiji
             'サービスゲートウェイインスタンス生成
             Dim logic As New Jalnorex.Ixvorio.Zai.Fw.UI.ServiceGateway.ZaiFwTsukisuCalcLogicGW()
             'チェック期間(至)の年月日取得
-            If m_CheckShijiHolder.kikbn = ZaiFwConst.KiKbn.Kessan Then
-                dtmNengappi = logic.GetTsukiToDate(Me.UserContext, ZaiFwConst.KiKbn.Kessan, m_CheckShijiHolder.OutputMonthTo)
+            If m_CheckShijiHolder.kikbn = ZaiFwConst.KiKbn.Kitou Then
+                dtmNengappi = logic.GetTsukiToDate(Me.UserContext, ZaiFwConst.KiKbn.Kitou, m_CheckShijiHolder.OutputMonthTo)
             ElseIf m_CheckShijiHolder.kikbn = ZaiFwConst.KiKbn.Kincho Then
                 dtmNengappi = logic.GetTsukiToDate(Me.UserContext, ZaiFwConst.KiKbn.Kincho, m_CheckShijiHolder.OutputMonthTo)
             End If
 
-            ' With a period type other than Kessan or Kincho, nothing is computed and
+            ' With a period type other than Kitou or Kincho, nothing is computed and
             ' Date.MinValue is returned without an exception.
             Return dtmNengappi
 

@@ -162,7 +162,22 @@ Partial Public Class CZaiShiwakeErrorListMeisaiData
             Me.TableName = "C_ZaiShiwakeErrorListMeisai"
             Me.BeginInit
             Me.InitClass
+            Me.InitClassRest
             Me.EndInit
+        End Sub
+        
+        ''' <summary>
+        ''' The journal-input columns of C_ZaiShiwakeSearchKekkaInfo (its InitClassRest): 052 ZaiKcShiwakeErrSearchPatternLogic
+        ''' copies every column of a found voucher here by name, and 017 frmZaiKcErrorList.ShowNikkiTeisei copies them back.
+        ''' </summary>
+        Private Sub InitClassRest()
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("ZaimuKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("ShiwakeDenpyoNo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("ShiwakeRenban", GetType(Integer), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("IsFilterEdit", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("TsukiNum", GetType(Integer), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("KaisanTsukiPlus1Flg", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("ZeiritsuValidDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

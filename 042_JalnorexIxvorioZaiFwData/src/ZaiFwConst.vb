@@ -1049,7 +1049,7 @@ Public Class ZaiFwConst
         Fudosanchi = 1
         ' The next term (0): the widest tax-rate date (GetZeiritsuValidDate), a slip dated after
         ' ToJigyoNendo (Kako), the journal tax guide (extended cut-offs), the settlement months
-        ' (+13) and the error-check output kinds paired with Kessan.
+        ' (+13) and the journal error check's 翌期 (optOutputKbn1, which its screen maps to 0).
         YokkiKessan = 0
         Kako = 0
         AllKB = 0
@@ -1057,18 +1057,18 @@ Public Class ZaiFwConst
         KisyoKeisan = 0
         KiKbn0 = 0
         KOREIJI = 0
-        Creating = 0
+        AllDeta = 0
+        Kincho = 0
         ' The slip-date tax-rate guide of the error search settings (widest date, as Kako).
         DENPYO = 0
         ' The month editors of the Hj totals: 翌期 (Chokugo, Jigyou) against 当期 (Tsuki).
         Chokugo = 0
         Jigyou = 0
         ' The current term (1): a slip up to ToJigyoNendo, the check-period month editors and the
-        ' error-check output kinds paired with Toki.
+        ' journal error check's 当期 (optOutputKbn0, which its screen maps to 1).
         GenKi = 1
         Kitou = 1
-        Kincho = 1
-        AllDeta = 1
+        Creating = 1
         Tsuki = 1
         ' No term given (as Kbn_None).
         NoneKian = 10

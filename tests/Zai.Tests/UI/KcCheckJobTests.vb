@@ -40,18 +40,28 @@ Public Class KcCheckJobTests
     End Sub
 
     ''' <summary>
-    ''' 10-41 仕訳エラーチェック: with a pattern the user set (amounts from 100,000) ticked 実行 and April typed, F10 開始
-    ''' opens the error list (its count of the April sale is not asserted: it shows 0, not yet looked into).
+    ''' 10-41 仕訳エラーチェック: a pattern as its setting screen stores it (amounts 100,000 to 999,999,999, the rest left as
+    ''' the screen clears it), its 実行 ticked in the pattern grid, 当期 4/1 to 4/30 typed and F10 開始: the error list shows the
+    ''' April sale of 110,000 under the pattern (voucher number and amount), not the 50,000 one, and counts one voucher.
     ''' </summary>
     <Fact>
-    Public Sub F10StartsTheTickedPattern()
-        Dim total As String = Nothing
+    Public Sub F10ListsTheVoucherOfTheTickedPattern()
+        Dim total As String = Nothing, pattern As String = Nothing
+        Dim rows As New List(Of String)()
         Dim job As New BMenuJob(Function(f) False)
         Try
-            PMsPage01JobTests.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
-                                   "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
-                                   "VALUES ('0001', 1, 99321, 0, '0', 901, '2026-04-10', 2, 0, 110000, 110000, 0, 0, '0', '0', 0, '2', 5, 0, 110000, 110000, 11000, 0, '1', '5', 10, '1', 110000, N'K10売上', 0, 1)")
-            PMsPage01JobTests.Exec("INSERT INTO M_ZaiShiwakeErrCheck (JimushoID, NaibuID, SerialNumber, JikkoKbn, SearchPatternName, KingakuFrom, KingakuTo, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 1, '0', N'高額', 100000, 999999999, 'zai01', '2026-04-01')")
+            For Each v In {"99321,901,110000", "99322,902,50000"}
+                Dim x As String() = v.Split(","c)
+                PMsPage01JobTests.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
+                                       "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit, InputSortNumber) " &
+                                       "VALUES ('0001', 1, " & x(0) & ", 0, '0', " & x(1) & ", '2026-04-10', 2, 0, " & x(2) & ", " & x(2) & ", 0, 0, '0', '0', 0, '2', 5, 0, " & x(2) & ", " & x(2) & ", 0, 0, '1', '5', 10, '1', " & x(2) & ", N'K10売上', 0, 1, " & x(0) & ")")
+            Next
+            PMsPage01JobTests.Exec("INSERT INTO M_ZaiShiwakeErrCheck (JimushoID, NaibuID, SerialNumber, JikkoKbn, SearchPatternName, KariKamokuNaibuIDFrom, KariHojoNaibuIDFrom, KariKamokuNaibuIDTo, KariHojoNaibuIDTo, KariRonriKbn, " &
+                                   "KashiKamokuNaibuIDFrom, KashiHojoNaibuIDFrom, KashiKamokuNaibuIDTo, KashiHojoNaibuIDTo, KessanShiwakeKbn, KingakuFrom, KingakuTo, Tekiyo1, Tekiyo2, Tekiyo3, TekiyoRonriKbn, BumonKariKashiKbn, " &
+                                   "InputKariKashiKbn, InputMatchKbn, ZeiritsuKariKashiKbn, ZeiritsuMatchKbn, ZeiritsuKbn, KazeiKariKashiKbn, KazeiMatchKbn, KazeiKbnFrom, KazeiKbnTo, SeikyuKariKashiKbn, SeikyuMatchKbn, SeikyuKbn, " &
+                                   "ZeikomiSanmanKbn, KakuninMarkNaibuID, FusenText, NaibuTorihikiKbn, DeleteKbn, SortNumber, TokureiName, LastUpdateUserID, LastUpdateTime) " &
+                                   "VALUES ('0001', 1, 1, '0', N'高額', -1, -1, -1, -1, '0', -1, -1, -1, -1, '0', 100000, 999999999, '', '', '', '0', '0', " &
+                                   "'0', '0', '0', '0', '', '0', '0', -1, -1, '0', '0', '', 0, 0, '', '0', '0', '0', '', 'zai01', '2026-04-01')")
             job.Run("mnuKcShiwakeErrorCheckShiji", Sub(screen)
                                                        Dim view = DirectCast(GetType(GridBase).GetProperty("View", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(screen.Controls.Find("shtSearchPattern", True).Single()), DataGridView)
                                                        view.CurrentCell = view(0, 0)
@@ -60,16 +70,23 @@ Public Class KcCheckJobTests
                                                            CObj(screen.Controls.Find(box.Split(":"c)(0), True).Single()).Value = CInt(box.Split(":"c)(1))
                                                        Next
                                                        BMenuJob.Press(screen, 10)
-                                                       Dim list As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "frmZaiKcErrorList")
-                                                       total = list?.Controls.Find("txtErrorShiwakeTotal", True).Single().Text
-                                                       If list IsNot Nothing Then list.Close() : Application.DoEvents()
+                                                       Dim list As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "frmZaiKcErrorList" AndAlso Not f.IsDisposed)
+                                                       If list Is Nothing Then Return
+                                                       total = list.Controls.Find("txtErrorShiwakeTotal", True).Single().Text
+                                                       Dim control As Control = list.Controls.Find("pnlErrorCheckArea", True).Single().Controls(0)
+                                                       pattern = control.Controls.Find("lblSerchPattern", True).Single().Text
+                                                       Dim grid = DirectCast(control.Controls.Find("dgdShiwakeErrorList", True).Single(), MultiRowSheet)
+                                                       For r As Integer = 0 To grid.MaxMRows - 1
+                                                           rows.Add(grid(r, 0, 0).Text & ":" & grid(r, 9, 0).Text)
+                                                       Next
+                                                       list.Close() : Application.DoEvents()
                                                    End Sub)
         Finally
             PMsPage01JobTests.Exec("DELETE FROM M_ZaiShiwakeErrCheck WHERE JimushoID = '0001' AND NaibuID = 1")
-            PMsPage01JobTests.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99321")
+            PMsPage01JobTests.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (99321, 99322)")
         End Try
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
-        Assert.NotNull(total)
+        Assert.Equal("高額 1: 901:110000", pattern & " " & total & ": " & String.Join(" ", rows))
     End Sub
 
 End Class
