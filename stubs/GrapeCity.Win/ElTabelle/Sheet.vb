@@ -429,6 +429,8 @@ Namespace GrapeCity.Win.ElTabelle
 
         Private Sub View_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs) Handles View.CellBeginEdit
             If Not IsEditable(e.RowIndex, e.ColumnIndex) Then e.Cancel = True
+            ' a check box cell is not typed into: its click (View_CellClick) sets its value, not the mark it shows
+            If TypeOf EditorAt(e.RowIndex, e.ColumnIndex) Is Editors.CheckBoxEditor Then e.Cancel = True
             If Not e.Cancel AndAlso Not OnEditBeginning(e.RowIndex, e.ColumnIndex) Then e.Cancel = True
         End Sub
 
