@@ -1488,6 +1488,10 @@ INSERT INTO M_ZaiEtaxKanjoKamokuMappingGenpon (JimushoID, NaibuID, KamokuTaikeiI
        (N'0001', NULL, -1, N'13', 0, N'10', N'A01', N'030', N'zai01', N'2026-04-01'),
        (N'0001', NULL, -1, N'71', 0, N'10', N'A01', N'900', N'zai01', N'2026-04-01'),
        (N'0001', NULL, -1, N'0', 0, N'10', N'D01', N'010', N'zai01', N'2026-04-01');
+-- The report names of the office (M_ZaiChohyoName), listed by 13-61 詳細出力設定 (019 frmZaiSpShosaiOutputSetteiInput) with
+-- its 設定 button per report: 1 the statements and 5 the trial balance, laid out above
+INSERT INTO M_ZaiChohyoName (JimushoID, ChohyoNumber, ChohyoName, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'決算書', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiChohyoName (JimushoID, ChohyoNumber, ChohyoName, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 5, N'試算表', N'zai01', N'2026-04-01');
 -- The sign each account and total account carries into its total (TotalSeifuKbn / SeifuKbn): the code reads 'P' (plus) or
 -- 'M' (minus), as the detailed-output settings write it (019 frmZaiSpShosaiSettei.3.vb:186); the seeded ones all add.
 UPDATE M_ZaiKanjoKamoku SET TotalSeifuKbn = N'P' WHERE JimushoID = N'0001' AND NaibuID = 1;
