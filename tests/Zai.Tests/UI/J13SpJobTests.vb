@@ -1,0 +1,42 @@
+Imports Jalnorex.Ixvorio.Zai.Fw.UI
+
+''' <summary>
+''' Page 13 (特別処理) jobs pressed on their own menu buttons: the account-system change (62).
+''' </summary>
+<Collection("Database")>
+Public Class J13SpJobTests
+
+    ''' <summary>
+    ''' 13-62 科目体系変更: the current system shows its name and account count; 変更 lists the office's account systems,
+    ''' its number typed and 確認 pressed put it into 変更する科目体系 and offer F10 開始.
+    ''' </summary>
+    <Fact>
+    Public Sub AccountSystemChosenInTheListIsTheOneToChangeTo()
+        Dim listed As String = Nothing, current As String = Nothing, chosen As String = Nothing, f10 As String = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If TypeOf f Is frmZaiFwKamokuTaikeiList Then
+                                        Dim list = DirectCast(f.Controls.Find("shtKamokuList", True).Single(), GrapeCity.Win.ElTabelle.Sheet)
+                                        If list.MaxRows > 0 Then listed = list(1, 0).Text & " " & list(2, 0).Text & " " & list(4, 0).Text & " " & list(5, 0).Text
+                                        J02SwJobTests.TypeInto(f.Controls.Find("txtNumber", True).Single(), "1")
+                                        DirectCast(f.Controls.Find("btnKakunin", True).Single(), Button).PerformClick()
+                                        Return True
+                                    End If
+                                    Return False
+                                End Function)
+        job.Run("mnuSpKamokuTaikeiHenko", Sub(screen)
+                                              Dim now = DirectCast(screen.Controls.Find("dgdGenzaiShiyoKamokuTaikei", True).Single(), GrapeCity.Win.ElTabelle.MultiRowSheet)
+                                              current = now(0, 0, 0).Text & " " & now(0, 1, 0).Text
+                                              DirectCast(screen.Controls.Find("btnUpdate", True).Single(), Button).PerformClick()
+                                              Application.DoEvents()
+                                              Dim target = DirectCast(screen.Controls.Find("dgdHenkoKamokuTaikei", True).Single(), GrapeCity.Win.ElTabelle.MultiRowSheet)
+                                              chosen = target(0, 0, 0).Text & " " & target(0, 2, 0).Text & " " & target(0, 3, 0).Text
+                                              f10 = DirectCast(screen.Controls.Find("uclBaseFunction", True).Single(), Jalnorex.Ixvorio.Framework.UI.JalnorexFunctionControl).F10KeyText
+                                          End Sub)
+        Assert.Empty(job.Errors)
+        Assert.StartsWith("一般法人 ", current)
+        Assert.Equal("1 一般法人 法人 一般", listed)
+        Assert.Equal("一般法人 法人 一般", chosen)
+        Assert.Equal("開始", f10)
+    End Sub
+
+End Class
