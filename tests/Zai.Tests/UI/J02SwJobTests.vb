@@ -8,7 +8,7 @@ Imports Jalnorex.Ixvorio.Zai.Sw.DataAccess
 
 ''' <summary>
 ''' The journal jobs of page 02 (仕訳入力・月次処理), each pressed on its own menu button: the journal entry (31) of a typed
-''' voucher, the daily totals (37) recounted for a typed day, the distributed-input reflection (39) posting the chosen
+''' voucher, the verify (34) of a month's voucher, the daily totals (37) recounted for a typed day, the distributed-input reflection (39) posting the chosen
 ''' user's pending vouchers, and the machine setting (41), whose screen no part holds.
 ''' </summary>
 <Collection("Database")>
@@ -187,6 +187,38 @@ Public Class J02SwJobTests
         Assert.Contains(listed, Function(l) l.StartsWith("j02user2"))
         Assert.Equal(1, posted)
         Assert.Equal(1, pending)
+    End Sub
+
+    ''' <summary>
+    ''' 02-34: April typed as the month to verify and Enter pressed: the April sale (110,000 at 10% outside tax, the test's
+    ''' own) stands as the voucher to verify with its tax 11,000, and no error box is shown.
+    ''' </summary>
+    <Fact>
+    Public Sub VerifyShowsTheMonthsVoucherWithItsTax()
+        Dim amount As String = Nothing, tax As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                J02GtOutputJobTests.Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
+                                              "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
+                                              "VALUES ('0001', 1, 99023, 0, '0', 903, @p0, 1, 0, 110000, 110000, 0, 0, '0', '0', 0, '2', 5, 0, 110000, 110000, 11000, 0, '1', '5', 10, '1', 110000, N'verify', 0, 1)", New Date(2026, 4, 10))
+                job.Run("mnuSwVerify", Sub(screen)
+                                           Dim month = screen.Controls.Find("uclVerifyTsuki", True).Single().Controls.Find("txtTsukiAppoint", True).Single()
+                                           TypeInto(month, "4")
+                                           GetType(Control).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(month, New Object() {Keys.Enter})
+                                           Application.DoEvents()
+                                           amount = screen.Controls.Find("txtPreKingaku", True).Single().Text
+                                           tax = screen.Controls.Find("txtPreShohizeigaku", True).Single().Text
+                                       End Sub)
+            Finally
+                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99023")
+            End Try
+        End Using
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.DoesNotContain(job.Messages, Function(m) m.Contains("例外"))
+        Assert.Equal("110,000", amount)
+        Assert.Equal("11,000", tax)
     End Sub
 
     ''' <summary>02-41: the machine setting's screen stands in no part; the press gives the program's own answer, no error.</summary>
