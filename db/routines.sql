@@ -3496,7 +3496,7 @@ GO
 
 
 -- UP_ZaiFw2DenpyoSearch: the voucher search, in the columns of C_ZaiShiwakeSearchKekkaInfo (the voucher's columns, and the
--- codes and names of the accounts, sub-accounts, departments, tax categories and rates of both sides, and the voucher's
+-- codes and names of the accounts, sub-accounts, departments, tax categories (whether taxable, whether billing) and rates of both sides, and the voucher's
 -- year and month KiKbn/Tsukisu in the current year's months, 13 for a settlement voucher, as 031 ZaiFw2DenpyoSearchLogic
 -- sets them for its other searches; 084 ZaiSwCheckListOutputCreateLogic reads them). Conditions, each left
 -- out when not given (0, -1, '' or NULL): the dates @DenpyoDateYear/Month/DayFrom-To (month 13, the settlement month, on the
@@ -3536,6 +3536,7 @@ SELECT D.JimushoID, D.NaibuID, D.SerialNumber, D.DeleteKbn, D.KessanKbn, D.Naibu
        KariC.HyojiName1 AS KariKazeiKbnName1,
        KariC.HyojiName2 AS KariKazeiKbnName2,
        KariC.HyojiName3 AS KariKazeiKbnName3,
+       KariC.KazeiYukoKbn AS KariKazeiYukoKbn, KariC.SeikyuYukoKbn AS KariSeikyuYukoKbn,
        KariZ.Zeiritsu AS KariZeiritsu,
        KariZ.ZeiritsuName AS KariZeiritsuName,
        KashiK.KamokuCode AS KashiKamokuCode,
@@ -3550,6 +3551,7 @@ SELECT D.JimushoID, D.NaibuID, D.SerialNumber, D.DeleteKbn, D.KessanKbn, D.Naibu
        KashiC.HyojiName1 AS KashiKazeiKbnName1,
        KashiC.HyojiName2 AS KashiKazeiKbnName2,
        KashiC.HyojiName3 AS KashiKazeiKbnName3,
+       KashiC.KazeiYukoKbn AS KashiKazeiYukoKbn, KashiC.SeikyuYukoKbn AS KashiSeikyuYukoKbn,
        KashiZ.Zeiritsu AS KashiZeiritsu,
        KashiZ.ZeiritsuName AS KashiZeiritsuName,
        T.KiKbn AS KiKbn,

@@ -90,6 +90,17 @@ Public Class J02GtOutputJobTests
         Assert.Contains("110,000", result.Text)
     End Sub
 
+    ''' <summary>02-35: the check list prints the voucher's credit side with its tax category and 10% rate.</summary>
+    <Fact>
+    Public Sub CheckListPrintsTheCreditSidesTaxCategoryAndRate()
+        Dim result = Print("mnuSwCheckListOutput", "ZaiSwCheckListStandardOutputEdit", "uclOutputFromMonth uclOutputToMonth")
+        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
+        Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
+        Assert.Contains("TextBox Kingaku: 110,000", result.Text)
+        Assert.Contains("TextBox KashiKazeiKbn: 10", result.Text)
+        Assert.Contains("TextBox KashiZeiritsuKbn: 10.00%", result.Text)
+    End Sub
+
     <Theory>
     <InlineData("mnuGtNikiHikakuShisanhyoOutput", "ZaiGtNikiHikakuShisanhyoOutputEditControl")>
     <InlineData("mnuGtRengetsuTaishakuOutput", "ZaiGtRengetsuTaishakuOutputEditControl")>
