@@ -97,7 +97,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
     ''' <summary>
     ''' 和暦の日付入力欄。元号・年・月・日の欄(cmbEra/cmbYear/cmbMonth/cmbDay)と、各欄の一覧を開くボタン
-    ''' (btnEra/btnYear/btnMonth/btnDay)を持ちます。Value は入力された日付(未入力・誤りは Nothing)、
+    ''' (btnEra/btnYear/btnMonth/btnDay、幅 0 で置き、一覧は各欄の矢印が開きます)を持ちます。Value は入力された日付(未入力・誤りは Nothing)、
     ''' DBValue は同じく DBNull です。Enter/Tab/→ で次の欄へ、最後の欄からは KeyExit を発生させて次のコントロールへ移ります。
     ''' 年だけ入力して元号が空のときは DefaultEra の元号を補います。ErrorCheck で入力を検査します。
     ''' </summary>
@@ -487,7 +487,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             MyBase.OnLayout(e)
             If m_Labels Is Nothing Then Return
             Dim h As Integer = Me.ClientSize.Height
-            Dim btnW As Integer = 12
+            Dim btnW As Integer = 0 ' each part's own arrow opens its list; the separate buttons took the parts' room
             Dim labelW As Integer = 16
             Dim rest As Integer = Math.Max(40, Me.ClientSize.Width - 4 * btnW - 3 * labelW)
             Dim widths As Integer() = {rest * 4 \ 13, rest * 3 \ 13, rest * 3 \ 13, rest - rest * 4 \ 13 - 2 * (rest * 3 \ 13)}
