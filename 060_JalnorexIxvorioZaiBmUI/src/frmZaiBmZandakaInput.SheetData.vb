@@ -18,6 +18,8 @@ Partial Public Class frmZaiBmZandakaInput
             If column < captions.Length Then tsuki.ColumnHeaders(column, 0).Caption = captions(column)
             tsuki.Columns(column).Width = If(column = 0, 50, If(column = 1, 120, If(column < 5, 110, 0)))
             If column >= 2 Then tsuki.Columns(column).Editor = New GrapeCity.Win.ElTabelle.Editors.NumberEditor()
+            ' code and name are shown, not typed (the account search lands on the first column not locked)
+            tsuki.Columns(column).Lock = column < 2
         Next
         rengetsu.ColumnHeaders(0, 0).Caption = captions(0)
         rengetsu.ColumnHeaders(1, 0).Caption = captions(1)
@@ -25,6 +27,7 @@ Partial Public Class frmZaiBmZandakaInput
         For column As Integer = 0 To 14
             rengetsu.Columns(column).Width = If(column = 0, 50, If(column = 1, 120, 80))
             If column >= 2 Then rengetsu.Columns(column).Editor = New GrapeCity.Win.ElTabelle.Editors.NumberEditor()
+            rengetsu.Columns(column).Lock = column < 2
         Next
         MyBase.OnLoad(e)
     End Sub

@@ -4,11 +4,11 @@ Imports Jalnorex.Ixvorio.Framework.UI
 
 ''' <summary>
 ''' The department balance job of 060 (mnuBmZandakaInput, frmZaiBmZandakaInput): after a department code and the
-''' month (経過月 April) are entered, an April debit amount typed on the department account's row (売上高, made a
-''' department account for the test) is stored for that department, account and the current period
-''' (M_ZaiBumonKamokuZandaka.KarikataHasseiGaku1) when 確認 is pressed (which then clears the screen for the next
-''' department, as its code says, rather than closing it). Department, balance rows and the account's setting are the
-''' test's own and put back at the end.
+''' month (経過月 13, the settlement month: the months from the journal's start month April on come from vouchers and
+''' stay locked) are entered, the account code 511 typed into 科目コード puts the cursor on that account's balance
+''' (残高, not its name), and a balance typed there is stored for that department, account and the current period
+''' when 確認 is pressed (which then clears the screen for the next department, as its code says, rather than closing
+''' it). Department, balance rows and the account's setting are the test's own and put back at the end.
 ''' </summary>
 <Collection("Database")>
 Public Class BBmZandakaInputJobTests
@@ -33,24 +33,28 @@ Public Class BBmZandakaInputJobTests
                                                  code.Text = "B49"
                                                  GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(code, New Object() {EventArgs.Empty})
                                                  Application.DoEvents()
-                                                 ' The month the figures are for (経過月): April, the first month of the period.
+                                                 ' The month the figures are for (経過月): 13, the settlement month.
                                                  Dim month = screen.Controls.Find("uclKeikaTsuki", True).Single()
-                                                 DirectCast(month, Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor).Value = 4
-                                                 GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(month.Controls.Find("txtTsukiAppoint", True).Single(), New Object() {EventArgs.Empty})
-                                                 Application.DoEvents()
+                                                 J02SwJobTests.TypeInto(month.Controls.Find("txtTsukiAppoint", True).Single(), "13")
+                                                 PMsPage01JobTests.Validated(month)
                                                  Dim sheet = DirectCast(screen.Controls.Find("shtBumonKamokuZandakaTsuki", True).Single(), JalnorexSheetEx)
-                                                 If sheet.MaxRows > 0 Then
-                                                     listed = sheet(0, 0).Text
-                                                     sheet(2, 0).Value = 70000D
-                                                 End If
+                                                 Dim kamoku As Control = screen.Controls.Find("uclAtamadashiKamokuCode", True).Single()
+                                                 J02SwJobTests.TypeInto(kamoku, "511")
+                                                 PMsPage01JobTests.Validated(kamoku)
+                                                 Dim at = sheet.ActivePosition
+                                                 listed = sheet(0, at.Row).Text & " column " & at.Column
+                                                 sheet.EditState = True
+                                                 sheet.Controls.OfType(Of DataGridView)().Single().EditingControl.Text = "70000"
+                                                 sheet.EditState = False
+                                                 Application.DoEvents()
                                                  DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
                                                  Application.DoEvents()
                                              End Sub)
-                Using cmd As New SqlCommand("SELECT K.KamokuCode, Z.KiKbn, Z.KarikataHasseiGaku1 FROM M_ZaiBumonKamokuZandaka AS Z INNER JOIN M_ZaiKanjoKamoku AS K ON K.JimushoID = Z.JimushoID AND K.NaibuID = Z.NaibuID AND K.KamokuNaibuID = Z.KamokuNaibuID WHERE Z.JimushoID = '0001' AND Z.NaibuID = 1 AND Z.BumonNaibuID = @p0", con)
+                Using cmd As New SqlCommand("SELECT K.KamokuCode, Z.KiKbn, Z.KarikataHasseiGaku13, Z.KashikataHasseiGaku13 FROM M_ZaiBumonKamokuZandaka AS Z INNER JOIN M_ZaiKanjoKamoku AS K ON K.JimushoID = Z.JimushoID AND K.NaibuID = Z.NaibuID AND K.KamokuNaibuID = Z.KamokuNaibuID WHERE Z.JimushoID = '0001' AND Z.NaibuID = 1 AND Z.BumonNaibuID = @p0", con)
                     cmd.Parameters.AddWithValue("@p0", BumonNaibuID)
                     Using reader As SqlDataReader = cmd.ExecuteReader()
                         While reader.Read()
-                            stored.Add(String.Format("{0} {1} {2:0}", reader(0), reader(1), reader(2)))
+                            stored.Add(String.Format("{0} {1} {2:0} {3:0}", reader(0), reader(1), reader(2), reader(3)))
                         End While
                     End Using
                 End Using
@@ -62,8 +66,8 @@ Public Class BBmZandakaInputJobTests
             End Try
         End Using
         Assert.Empty(job.Errors)
-        Assert.Equal("511", listed)
-        Assert.Equal(New String() {"511 1 70000"}, stored.ToArray())
+        Assert.Equal("511 column 4", listed)
+        Assert.Equal(New String() {"511 1 0 70000"}, stored.ToArray())
     End Sub
 
     Private Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)
