@@ -297,10 +297,12 @@ INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, 
 -- output style of the client (the output screens read row 0; every setting at its default, NULL read as 0/''; the trial
 -- balance's line spacing '0' 自動 as its style screen writes it, 058 frmZaiFw2ShisanhyoYoshikiSettei.4.vb:458-461, since
 -- 063 ZaiGtHokokushikiShisanhyoOutputEdit sizes its lines by that value); the budget control table on plain paper ('0' 白紙,
--- 058 frmZaiFw2YosanKanriYoshikiSettei), since 073 frmZaiKaYosanKanriOutput lists its report by that value alone; the
+-- 058 frmZaiFw2YosanKanriYoshikiSettei), since 073 frmZaiKaYosanKanriOutput lists its report by that value alone, with its
+-- income statement and manufacturing cost lines output (that page's first choices; with both off it says there is nothing
+-- to print, and 047 ZaiKaYosanKanriOutputCreateLogic reads no line of report 1); the
 -- closing statements' paper '0' 勘定式 (the first choice of 058 frmZaiFw2KessanYoshikiSettei), since 006 frmZaiKsOutput
 -- shows its report choices by that value and refuses any other
-INSERT INTO M_ZaiOutputStyle (JimushoID, NaibuID, ShKeisanUchiZeigaiPLKamokuOutputKbn, ShisanhyoPaperKbn, ShisanhyoGyokanKbn, YosanKanriHyoPaperKbn, KessanYoshiShuruiKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 0, N'1', N'0', N'0', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiOutputStyle (JimushoID, NaibuID, ShKeisanUchiZeigaiPLKamokuOutputKbn, ShisanhyoPaperKbn, ShisanhyoGyokanKbn, YosanKanriHyoPaperKbn, YosanKanriHyoSonnekiOutput, YosanKanriHyoSeizoOutput, KessanYoshiShuruiKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 0, N'1', N'0', N'0', 1, 1, N'0', N'zai01', N'2026-04-01');
 -- the comparison statements' styles at their style screens' first choices (058 frmZaiFw2GokiTaihi*YoshikiSettei,
 -- frmZaiFw2SankiHikakuSonnekiYoshikiSettei, frmZaiFw2BumonSankiHikakuSonnekiSettei, frmZaiFw2BumonNikiHikakuSonnekiSettei): closing
 -- entries included, yen, occurrence amounts, earlier periods at their year-end ('0', 032/087 read month 13), trend base the period

@@ -1,11 +1,14 @@
 Imports Jalnorex.Ixvorio.Zai.Fw.UI
 
 ''' <summary>
-''' Two department outputs of 060 on the department page (offered with the client's department management on, its
-''' user's own setting): the monthly table (mnuBmRengetsuOutput, frmZaiBmRengetsuOutput, report
-''' ZaiBmRengetsuOutputEditControl) and the budget control table (mnuBmYosanKanriOutput, frmZaiBmYosanKanriOutput, report
-''' ZaiBmYosanKanriOutputEditControl). April of the current year printed (PDF) shows the test's department with its
-''' April voucher (支払手数料 to 現金). The test writes what the user sets up first: the department, and a line of the
+''' Three department outputs of 060 on the department page (offered with the client's department management on, its
+''' user's own setting): the income statement (05-51 mnuBmSonnekiOutput, report ZaiBmSonnekiOutputEditControl), the
+''' monthly table (mnuBmRengetsuOutput, frmZaiBmRengetsuOutput, report ZaiBmRengetsuOutputEditControl) and the budget
+''' control table (mnuBmYosanKanriOutput, frmZaiBmYosanKanriOutput, report ZaiBmYosanKanriOutputEditControl), and the
+''' client's budget control table of page 07 (07-31 mnuKaYosanKanriOutput, report ZaiKaYosanKanriOutputEditControl).
+''' April of the current year printed (PDF) shows the test's department (on the department outputs) and its April
+''' voucher (支払手数料 to 現金; 07-31 in thousand yen, its style's unit). The income statement's range is chosen as the
+''' departments under their parents (its first choice, the summary targets, holds none). The test writes what the user sets up first: the department, and a line of the
 ''' income statement (report 1, section 3) holding 支払手数料, as the report order (M_ZaiChohyoOrder with its account,
 ''' M_ZaiChohyoInyoKamoku, which the view V_ZaiChohyoOrderEx joins) holds it; all is removed at the end.
 ''' </summary>
@@ -17,9 +20,11 @@ Public Class BBmRengetsuYosanKanriJobTests
     Private Const Renban As Integer = 9960
 
     <Theory>
-    <InlineData("mnuBmRengetsuOutput", "ZaiBmRengetsuOutputEditControl")>
-    <InlineData("mnuBmYosanKanriOutput", "ZaiBmYosanKanriOutputEditControl")>
-    Public Sub PrintsTheDepartmentsVoucherOfTheMonth(menuID As String, report As String)
+    <InlineData("mnuBmSonnekiOutput", "ZaiBmSonnekiOutputEditControl", "B60部門", "6,060", True)>
+    <InlineData("mnuBmRengetsuOutput", "ZaiBmRengetsuOutputEditControl", "B60部門", "6,060", False)>
+    <InlineData("mnuBmYosanKanriOutput", "ZaiBmYosanKanriOutputEditControl", "B60部門", "6,060", False)>
+    <InlineData("mnuKaYosanKanriOutput", "ZaiKaYosanKanriOutputEditControl", "支払手数料", "TogetsuHassei: 6", False)>
+    Public Sub PrintsTheDepartmentsVoucherOfTheMonth(menuID As String, report As String, shown As String, amount As String, byParents As Boolean)
         Dim job As New BMenuJob(Function(f) False)
         Dim reports As String() = Nothing
         ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}},
@@ -33,6 +38,8 @@ Public Class BBmRengetsuYosanKanriJobTests
                     reports = Printed.Reports(report, Sub() job.Run(menuID, Sub(screen)
                                                                                DirectCast(screen.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
                                                                                DirectCast(screen.Controls.Find("uclToOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                                                               ' The income statement's range chosen as the departments under their parents (親部門), not summary targets.
+                                                                               If byParents Then DirectCast(screen.Controls.Find("optBumonHanniSelect1", True).Single(), RadioButton).Checked = True
                                                                                DirectCast(screen.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
                                                                                BMenuJob.Press(screen, 9)
                                                                            End Sub))
@@ -46,9 +53,10 @@ Public Class BBmRengetsuYosanKanriJobTests
                 End Try
             End Sub)
         Assert.Empty(job.Errors)
+        Assert.True(reports.Length = 1, String.Join(" | ", job.Messages))
         Dim text As String = Assert.Single(reports)
-        Assert.Contains("B60部門", text)
-        Assert.Contains("6,060", text)
+        Assert.Contains(shown, text)
+        Assert.Contains(amount, text)
     End Sub
 
 End Class
