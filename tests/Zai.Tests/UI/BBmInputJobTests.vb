@@ -1,0 +1,73 @@
+Imports System.Data.SqlClient
+Imports Jalnorex.Ixvorio.Framework.DataAccess
+Imports Jalnorex.Ixvorio.Framework.UI
+
+''' <summary>
+''' The department registration of 060 (05-31 mnuBmInput, frmZaiBmInput), offered with the client's department management
+''' on: a department typed into the first row (階層 0, コード, 部門名), 行追加 (F6) takes the cursor to the next blank row
+''' (as its code does while the sheet has one) and keeps its caption, a second department typed there, and 確認 saves
+''' both (M_CmmZaiKomonsakiBumonInfo) and closes the screen.
+''' The departments are the test's own and removed at the end.
+''' </summary>
+<Collection("Database")>
+Public Class BBmInputJobTests
+
+    <Fact>
+    Public Sub TypedDepartmentsAreAddedAndSaved()
+        Dim caption As String = Nothing
+        Dim rowAfterF6 As Integer = -1
+        Dim stored As New List(Of String)()
+        Dim job As New BMenuJob(Function(f) False)
+        Dim departments As Object()() = New Object()() {New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}}
+        Dim bumonKanri As Object() = ClientSettings.Switch(departments)
+        Try
+            job.Run("mnuBmInput", Sub(screen)
+                                      Dim sheet = DirectCast(screen.Controls.Find("shtBumonInfo", True).Single(), JalnorexSheetEx)
+                                      sheet.Focus()
+                                      Application.DoEvents()
+                                      TypeRow(sheet, 0, "B31", "B31営業")
+                                      BMenuJob.Press(screen, 6)
+                                      rowAfterF6 = sheet.ActivePosition.Row
+                                      caption = DirectCast(screen.Controls.Find("uclBaseFunction", True).Single(), JalnorexFunctionControl).F6KeyText
+                                      TypeRow(sheet, sheet.ActivePosition.Row, "B32", "B32管理")
+                                      DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                      Application.DoEvents()
+                                  End Sub)
+            Using con As SqlConnection = Connection.Create("Pap05DB")
+                con.Open()
+                Using cmd As New SqlCommand("SELECT BumonCode, BumonName, BumonLevel FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonCode IN ('B31', 'B32') ORDER BY BumonCode", con)
+                    Using reader As SqlDataReader = cmd.ExecuteReader()
+                        While reader.Read()
+                            stored.Add(String.Format("{0} {1} {2}", reader(0), reader(1), reader(2)))
+                        End While
+                    End Using
+                End Using
+            End Using
+        Finally
+            Using con As SqlConnection = Connection.Create("Pap05DB")
+                con.Open()
+                Using cmd As New SqlCommand("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonCode IN ('B31', 'B32')", con)
+                    cmd.ExecuteNonQuery()
+                End Using
+            End Using
+            ClientSettings.Restore(departments, bumonKanri)
+        End Try
+        Assert.Empty(job.Errors)
+        Assert.Equal(1, rowAfterF6)
+        Assert.Equal("行追加", caption)
+        Assert.Equal(New String() {"B31 B31営業 0", "B32 B32管理 0"}, stored.ToArray())
+    End Sub
+
+    ''' <summary>Types level 0, the code and the name into the row's cells, each as the user types into a cell.</summary>
+    Private Shared Sub TypeRow(sheet As JalnorexSheetEx, row As Integer, code As String, name As String)
+        Dim view As DataGridView = sheet.Controls.OfType(Of DataGridView)().Single()
+        For Each cell As KeyValuePair(Of Integer, String) In {New KeyValuePair(Of Integer, String)(0, "0"), New KeyValuePair(Of Integer, String)(1, code), New KeyValuePair(Of Integer, String)(10, name)}
+            sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(cell.Key, row)
+            sheet.EditState = True
+            view.EditingControl.Text = cell.Value
+            sheet.EditState = False
+            Application.DoEvents()
+        Next
+    End Sub
+
+End Class
