@@ -54,6 +54,46 @@ Public Class M4BmDepartmentListJobTests
         Assert.Equal(New String() {"M41 M4部門" & kind}, shown.ToArray())
     End Sub
 
+    ''' <summary>
+    ''' 05-32 / 05-33 from their menu buttons (offered with the client's department management on): a department's code,
+    ''' name and reading typed into the list's first row are saved by 確認 as a department of the screen's kind, and the
+    ''' screen opened again lists it.
+    ''' </summary>
+    <Theory>
+    <InlineData("mnuBmHaifusakiInput", "1")>
+    <InlineData("mnuBmNinniShukeisakiInput", "2")>
+    Public Sub TypedDepartmentIsSavedAsTheScreensKind(menuID As String, kind As String)
+        Dim stored As Object = Nothing
+        Dim shownAgain As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Dim departments As Object()() = New Object()() {New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}}
+        Dim bumonKanri As Object() = ClientSettings.Switch(departments)
+        Try
+            job.Run(menuID, Sub(screen)
+                                Dim sheet = DirectCast(screen.Controls.Find("dgdBumonInfo", True).Single(), JalnorexMultiRowSheetEx)
+                                Dim view As DataGridView = sheet.Controls.OfType(Of DataGridView)().Single()
+                                For Each typed In {New With {.Column = 0, .Text = "M43"}, New With {.Column = 1, .Text = "M4入力部門"}, New With {.Column = 2, .Text = "M4ﾆｭｳﾘｮｸ"}}
+                                    sheet.ActivePosition = New GrapeCity.Win.ElTabelle.MPosition(0, typed.Column, 0)
+                                    sheet.EditState = True
+                                    view.EditingControl.Text = typed.Text
+                                    sheet.EditState = False
+                                    Application.DoEvents()
+                                Next
+                                DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                Application.DoEvents()
+                                Dim again = DirectCast(job.Open(menuID).Controls.Find("dgdBumonInfo", True).Single(), JalnorexMultiRowSheetEx)
+                                shownAgain = again(0, 0, 0).Text & " " & again(0, 1, 0).Text
+                            End Sub)
+            stored = Db.Scalar("SELECT KyotsuhiBumon FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonCode = 'M43'")
+        Finally
+            Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonCode = 'M43'")
+            ClientSettings.Restore(departments, bumonKanri)
+        End Try
+        Assert.Empty(job.Errors)
+        Assert.Equal(kind, CStr(stored))
+        Assert.Equal("M43 M4入力部門", shownAgain)
+    End Sub
+
     ''' <summary>Stores a department of the kind through the gateway the screen saves with.</summary>
     Private Shared Sub Store(context As Jalnorex.Ixvorio.Framework.Data.UserContextData, kind As String, code As String, name As String)
         Dim gw As New ZaiBmHaifuShukeiInputBusinessLogicGW()
