@@ -1,0 +1,62 @@
+Imports Jalnorex.Ixvorio.Framework.UI
+
+''' <summary>
+''' The allocation rates of 060 (05-35 mnuBmHaifuritsuInput, frmZaiBmHaifuritsuInput), offered with the client's department
+''' management on: the common-cost department's code typed lists the accounts with a column per allocation target; on
+''' 支払手数料's row the basis typed as 1 (配賦率指定) and 100 (%) typed for the target are saved by 確認, which closes the
+''' screen (M_ZaiHaifuKijun, M_ZaiBumonHaifuritsu 1.0000). The departments, their link (as 05-32 writes it) and the rows
+''' saved are the test's own and removed at the end.
+''' </summary>
+<Collection("Database")>
+Public Class BBmHaifuritsuInputJobTests
+
+    Private Const Kyotsuhi As Integer = 99351
+    Private Const Target As Integer = 99352
+
+    <Fact>
+    Public Sub TypedBasisAndRateAreSaved()
+        Dim listed As String = Nothing, closed As Boolean
+        Dim basis As Object = Nothing, rate As Object = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}},
+            Sub()
+                Try
+                    Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, @p0, 'K35', N'K35共通', '', '1', '0', '0', '0', 1)", Kyotsuhi)
+                    Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, @p0, 'T35', N'T35部門', '', '0', '0', '0', '0', 1)", Target)
+                    Db.Exec("INSERT INTO M_ZaiBumonHaifuShukei (JimushoID, NaibuID, BumonNaibuID, HaihusakiBumonNaibuID, KyotsuhiBumon) VALUES ('0001', 1, @p0, @p1, '1')", Kyotsuhi, Target)
+                    job.Run("mnuBmHaifuritsuInput", Sub(screen)
+                                                        Dim code As Control = screen.Controls.Find("uclBumonCode", True).Single()
+                                                        J02SwJobTests.TypeInto(code, "K35")
+                                                        PMsPage01JobTests.Validated(code)
+                                                        Dim sheet = DirectCast(screen.Controls.Find("shtBumonHaifuritsu", True).Single(), JalnorexSheetEx)
+                                                        Dim row As Integer = Enumerable.Range(0, sheet.MaxRows).First(Function(r) sheet(0, r).Text = "741")
+                                                        listed = sheet(1, row).Text & " " & sheet.ColumnHeaders(3, 2).Caption
+                                                        Dim view As DataGridView = sheet.Controls.OfType(Of DataGridView)().Single()
+                                                        For Each typed In {New With {.Column = 2, .Text = "1"}, New With {.Column = 3, .Text = "100"}}
+                                                            sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(typed.Column, row)
+                                                            sheet.EditState = True
+                                                            view.EditingControl.Text = typed.Text
+                                                            sheet.EditState = False
+                                                            Application.DoEvents()
+                                                        Next
+                                                        DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                                        Application.DoEvents()
+                                                        closed = screen.IsDisposed OrElse Not screen.Visible
+                                                    End Sub)
+                    basis = Db.Scalar("SELECT HaifuKijunCode FROM M_ZaiHaifuKijun WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0 AND KamokuNaibuID = 7", Kyotsuhi)
+                    rate = Db.Scalar("SELECT Haifuritsu FROM M_ZaiBumonHaifuritsu WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0 AND KamokuNaibuID = 7 AND HaihusakiBumonNaibuID = @p1", Kyotsuhi, Target)
+                Finally
+                    Db.Exec("DELETE FROM M_ZaiBumonHaifuritsu WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", Kyotsuhi)
+                    Db.Exec("DELETE FROM M_ZaiHaifuKijun WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", Kyotsuhi)
+                    Db.Exec("DELETE FROM M_ZaiBumonHaifuShukei WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", Kyotsuhi)
+                    Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID IN (@p0, @p1)", Kyotsuhi, Target)
+                End Try
+            End Sub)
+        Assert.Empty(job.Errors)
+        Assert.Equal("支払手数料 T35", listed)
+        Assert.True(closed)
+        Assert.Equal("1", CStr(basis))
+        Assert.Equal(1D, CDec(rate))
+    End Sub
+
+End Class
