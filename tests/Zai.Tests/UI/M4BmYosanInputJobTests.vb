@@ -1,13 +1,13 @@
 Imports System.Data.SqlClient
-Imports System.Threading
 Imports Jalnorex.Ixvorio.Framework.DataAccess
 Imports Jalnorex.Ixvorio.Framework.UI
-Imports Jalnorex.Ixvorio.Zai.Fw.UI
 
 ''' <summary>
-''' The department budget job of 060 (mnuBmYosanInput, frmZaiBmYosanInput): after a department code is
-''' entered, a month-1 budget typed on the first account's row is stored for that department, account and
-''' the current period (M_ZaiBumonYosan, KiKbn 1) when the screen closes; accounts left blank get no row. The
+''' The department budget job of 060 (05-36 mnuBmYosanInput, frmZaiBmYosanInput) from its menu button, with the client's
+''' department management on: after a department code is typed, 実績引用 (F7) opens its dialog with the 基準値 choices,
+''' whose 設定 quotes the department's accounts; back on the screen an annual budget typed on the first account's row
+''' is spread over the months and stored for that department, account and the current period (M_ZaiBumonYosan, KiKbn 1)
+''' by 確認; accounts left blank get no row. The
 ''' department is this test's own, and the sales account (511) is made a department account for the test; its
 ''' rows are deleted and the account put back at the end.
 ''' </summary>
@@ -20,46 +20,47 @@ Public Class M4BmYosanInputJobTests
     Public Sub CloseStoresTheTypedBudgetOfTheDepartment()
         Dim typedCode As String = Nothing
         Dim stored As New List(Of String)()
-        Dim errors As New List(Of String)()
+        Dim bases As String = Nothing, quoted As Integer = -1
+        ' 実績引用's dialog: its 基準値 list, and the accounts 設定 quotes (its question answered Yes); then closed.
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiBmYosanInyo" Then Return False
+                                    Dim kijun = DirectCast(f.Controls.Find("cboKijyunchi", True).Single(), ComboBox)
+                                    bases = kijun.Items.Count & " " & kijun.Text
+                                    DirectCast(f.Controls.Find("btnSettei", True).Single(), Button).PerformClick()
+                                    Application.DoEvents()
+                                    quoted = DirectCast(f.Controls.Find("shtBumonYosan", True).Single(), JalnorexSheetEx).MaxRows
+                                    Return False
+                                End Function)
         Using con As SqlConnection = Connection.Create("Pap05DB")
             con.Open()
             Try
                 Exec(con, "INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, BumonLevel, SortNumber, KyotsuhiBumon) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7)",
                      "0001", 1, BumonNaibuID, "M4Y", "M4予算部門", "0", BumonNaibuID, "0")
                 Exec(con, "UPDATE M_ZaiKanjoKamoku SET BumonShiyoKbn = @p2 WHERE JimushoID = @p0 AND NaibuID = @p1 AND KamokuCode = @p3", "0001", 1, 1, 511)
-                UiThread.Run(Sub()
-                                 Dim onError As ThreadExceptionEventHandler = Sub(s, e) errors.Add(e.Exception.ToString())
-                                 AddHandler Application.ThreadException, onError
-                                 Dim menu As frmZaiFwMenu = Program.CreateMenu()
-                                 Dim opened As Form = Nothing
-                                 Try
-                                     menu.Show()
-                                     Application.DoEvents()
-                                     Dim before As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
-                                     FormController.Instance.Open("frmZaiBmYosanInput", menu, Nothing)
-                                     Application.DoEvents()
-                                     opened = Application.OpenForms.Cast(Of Form)().First(Function(f) Not before.Contains(f) AndAlso f.Name = "frmZaiBmYosanInput")
-                                     Dim bumon As Control = opened.Controls.Find("uclBumonCode", True).Single()
-                                     Dim inner As Control = bumon.Controls.Find("txtBumonCode", True).Single()
-                                     inner.Text = "M4Y"
-                                     GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(inner, New Object() {EventArgs.Empty})
-                                     Application.DoEvents()
-                                     Dim sheet = DirectCast(opened.Controls.Find("shtBumonYosan", True).Single(), JalnorexSheetEx)
-                                     If sheet.MaxRows > 0 Then
-                                         typedCode = sheet(0, 0).Text
-                                         sheet(3, 0).Value = 120000D
-                                     End If
-                                     opened.Close()
-                                     Application.DoEvents()
-                                 Finally
-                                     If opened IsNot Nothing AndAlso Not opened.IsDisposed Then opened.Close()
-                                     Application.DoEvents()
-                                     If opened IsNot Nothing AndAlso Not opened.IsDisposed Then opened.Dispose()
-                                     menu.Close()
-                                     Application.DoEvents()
-                                     RemoveHandler Application.ThreadException, onError
-                                 End Try
-                             End Sub)
+                Dim departments As Object()() = New Object()() {New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}}
+                Dim bumonKanri As Object() = ClientSettings.Switch(departments)
+                Try
+                    job.Run("mnuBmYosanInput", Sub(screen)
+                                                   Dim bumon As Control = screen.Controls.Find("uclBumonCode", True).Single()
+                                                   J02SwJobTests.TypeInto(bumon, "M4Y")
+                                                   PMsPage01JobTests.Validated(bumon)
+                                                   Dim sheet = DirectCast(screen.Controls.Find("shtBumonYosan", True).Single(), JalnorexSheetEx)
+                                                   If sheet.MaxRows = 0 Then Return
+                                                   typedCode = sheet(0, 0).Text
+                                                   ' 実績引用 (F7): its dialog is looked at and closed by the job's answer above.
+                                                   BMenuJob.Press(screen, 7)
+                                                   ' The annual budget (年間予算額) typed on the first account's row.
+                                                   sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(2, 0)
+                                                   sheet.EditState = True
+                                                   sheet.Controls.OfType(Of DataGridView)().Single().EditingControl.Text = "120000"
+                                                   sheet.EditState = False
+                                                   Application.DoEvents()
+                                                   DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                                   Application.DoEvents()
+                                               End Sub)
+                Finally
+                    ClientSettings.Restore(departments, bumonKanri)
+                End Try
                 Using cmd As New SqlCommand("SELECT K.KamokuCode, Y.KiKbn, Y.YosanGaku1, Y.YosanGaku2 FROM M_ZaiBumonYosan AS Y INNER JOIN M_ZaiKanjoKamoku AS K ON K.JimushoID = Y.JimushoID AND K.NaibuID = Y.NaibuID AND K.KamokuNaibuID = Y.KamokuNaibuID WHERE Y.JimushoID = @p0 AND Y.NaibuID = @p1 AND Y.BumonNaibuID = @p2", con)
                     cmd.Parameters.AddWithValue("@p0", "0001")
                     cmd.Parameters.AddWithValue("@p1", 1)
@@ -76,10 +77,11 @@ Public Class M4BmYosanInputJobTests
                 Exec(con, "DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = @p0 AND NaibuID = @p1 AND BumonNaibuID = @p2", "0001", 1, BumonNaibuID)
             End Try
         End Using
-        Assert.Empty(errors)
-        Assert.False(String.IsNullOrEmpty(typedCode), "the department's accounts were not listed")
+        Assert.Empty(job.Errors)
         Assert.Equal("511", typedCode)
-        Assert.Equal(New String() {"511 1 120000 0"}, stored.ToArray())
+        Assert.Equal("1 前期実績推定値", bases)
+        Assert.Equal(3, quoted)
+        Assert.Equal(New String() {"511 1 10000 10000"}, stored.ToArray())
     End Sub
 
     Private Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)
