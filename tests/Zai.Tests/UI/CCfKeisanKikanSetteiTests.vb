@@ -7,7 +7,8 @@ Imports Jalnorex.Ixvorio.Zai.Fw.DataAccess
 ''' The cash-flow calculation period (048 frmZaiCfKeisanKikanSettei, menu mnuCfKeisanKikanSettei): for a client
 ''' using cash flow with no period yet, the half year chosen and F10, its questions answered Yes, takes the
 ''' financial data of the period's months and saves the period (kind "2", the period's first month to its sixth)
-''' in the basic information, after which the menu offers the other cash-flow jobs. The test starts from
+''' in the basic information (its question naming the new period in words), after which the menu offers the other
+''' cash-flow jobs. The test starts from
 ''' cash-flow accounts made from the client's account system (CFKamokuTaikeiID = KamokuTaikeiID, so F10 does
 ''' not rebuild them), and puts the basic information back and removes the cash-flow data F10 wrote at the end.
 ''' </summary>
@@ -43,6 +44,9 @@ Public Class CCfKeisanKikanSetteiTests
             Assert.Equal("2", saved.KeisanKikankbn)
             Assert.Equal(context.Komonsaki.FromJigyoNendo, saved.KeisanKikanFrom)
             Assert.Equal(context.Komonsaki.FromJigyoNendo.AddMonths(6).AddDays(-1), saved.KeisanKikanTo)
+            ' Its question names the new period in words, not the parameters' type name.
+            Assert.Contains(job.Messages, Function(m) m.Contains("令和 8年 4月 1日") AndAlso m.Contains("半期"))
+            Assert.DoesNotContain(job.Messages, Function(m) m.Contains("MessageParameter"))
         Finally
             Call New ZaiCfCfZaimuZandakaDac().DeleteInfoKikbnBetsuCfZaimuZandaka(context.JimushoID, context.Komonsaki.NaibuID, Jalnorex.Ixvorio.Zai.Cf.Data.ZaiCfConst.kikbn.futsuKi)
             Call New ZaiCFKanjoKamokuDac().DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID)
