@@ -205,6 +205,12 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             If m_ErrorTip IsNot Nothing Then m_ErrorTip.SetToolTip(Me, "")
         End Sub
 
+        ''' <summary>An entry that passed its checks (an emptied one too, as the code editors' checks say) keeps no error mark</summary>
+        Protected Overrides Sub OnValidated(e As EventArgs)
+            ClearError()
+            MyBase.OnValidated(e)
+        End Sub
+
         Public Sub CloseTip()
             If m_ErrorTip IsNot Nothing Then m_ErrorTip.Hide(Me)
         End Sub

@@ -70,6 +70,34 @@ Public Class BBmZandakaInputJobTests
         Assert.Equal(New String() {"511 1 0 70000"}, stored.ToArray())
     End Sub
 
+    ''' <summary>
+    ''' A department code no department has, typed and left, is refused (its message) and holds the screen; emptied and
+    ''' left again, 終了 (F12) closes the screen (the refused code's mark went with the entry that passed).
+    ''' </summary>
+    <Fact>
+    Public Sub AnUnknownCodeEmptiedLetsTheScreenClose()
+        Dim closed As Boolean
+        Dim job As New BMenuJob(Function(f) False)
+        ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}},
+            Sub()
+                job.Run("mnuBmZandakaInput", Sub(screen)
+                                                 Dim code As Control = screen.Controls.Find("uclBumonCode", True).Single().Controls.Find("txtBumonCode", True).Single()
+                                                 For Each typed As String In {"Z99", ""}
+                                                     J02SwJobTests.TypeInto(code, typed)
+                                                     Dim leaving As New System.ComponentModel.CancelEventArgs()
+                                                     GetType(Control).GetMethod("OnValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(code, New Object() {leaving})
+                                                     If Not leaving.Cancel Then GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(code, New Object() {EventArgs.Empty})
+                                                     Application.DoEvents()
+                                                 Next
+                                                 BMenuJob.Press(screen, 12)
+                                                 closed = screen.IsDisposed OrElse Not screen.Visible
+                                             End Sub)
+            End Sub)
+        Assert.Empty(job.Errors)
+        Assert.Contains(job.Messages, Function(m) m.Contains("部門コードが正しくありません"))
+        Assert.True(closed)
+    End Sub
+
     Private Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)
         Using cmd As New SqlCommand(sql, con)
             For i As Integer = 0 To values.Length - 1
