@@ -29,7 +29,7 @@ Namespace BusinessLogic
 
         Private Shared Function LogicData() As ZaiGtMotochoLogicData
             Dim kamoku As New ZaiKanjoKamokuData()
-            For Each k As Object() In New Object()() {New Object() {Keihi, "P1"}, New Object() {Karibarai, "B9"}}
+            For Each k As Object() In New Object()() {New Object() {Keihi, "P1"}, New Object() {Karibarai, "199"}}
                 Dim row As DataRow = kamoku.M_ZaiKanjoKamoku.NewRow()
                 row("JimushoID") = JimushoID
                 row("NaibuID") = 1
@@ -168,7 +168,7 @@ Namespace BusinessLogic
             y("NaibuID") = 1
             y("YosoShikibetsuID") = "KaribaraiShohizei"
             y("KamokuKbn") = "0"
-            y("YosoKbn") = "B9"
+            y("YosoKbn") = "199"
             yoso.M_ZaiYosoShikibetsu.Rows.Add(y)
             Assert.Equal(1, New ZaiYosoShikibetsuDac().InsertInfo(yoso))
             Try
@@ -180,7 +180,7 @@ Namespace BusinessLogic
 
                 Assert.Equal(New Decimal() {100D, 180D}, result.C_ZaiMotochoResult.Select(Function(r) r.Zandaka).ToArray())
             Finally
-                Call New ZaiYosoShikibetsuDac().DeleteInfo(JimushoID, "0", "KaribaraiShohizei", "B9")
+                Call New ZaiYosoShikibetsuDac().DeleteInfo(JimushoID, "0", "KaribaraiShohizei", "199")
             End Try
         End Sub
 

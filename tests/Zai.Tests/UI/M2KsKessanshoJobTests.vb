@@ -9,7 +9,8 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' conditions dialog answered with March and OK, the screen loads its pages; its F9 出力指示 opens the output dialog
 ''' (frmZaiKsOutput), whose F9 (no cover: its picture is in no part) prints through 004 ZaiKsKessanshoOutputEdit; F12
 ''' closes the screen. With J02GtOutputJobTests' April voucher (普通預金 110,000 to 売上高) the balance sheet and the
-''' income statement print its figures on the seeded lines of their report (7, the seeded paper's).
+''' income statement print its figures on the seeded lines of their report (7, the seeded paper's); with a voucher of
+''' 仮払消費税 (191, a consumption-tax element account) against 現金 the balance sheet prints that balance too.
 ''' </summary>
 <Collection("Database")>
 Public Class M2KsKessanshoJobTests
@@ -40,6 +41,9 @@ Public Class M2KsKessanshoJobTests
             con.Open()
             Try
                 J02GtOutputJobTests.InsertVoucher(con)
+                J02GtOutputJobTests.Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
+                                              "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
+                                              "VALUES ('0001', 1, 99931, 0, '0', 931, @p0, 10, 0, 8000, 8000, 0, 0, '0', '0', 0, '2', 1, 0, 8000, 8000, 0, 0, '0', '0', 0, '2', 8000, N'M2仮払消費税', 0, 1)", New Date(2026, 4, 10))
                 job.Run("mnuKsKessanshoInput", Sub(screen)
                                                    Assert.Equal("決算書作成・出力", screen.Text)
                                                    BMenuJob.Press(screen, 9)
@@ -48,6 +52,7 @@ Public Class M2KsKessanshoJobTests
                                                End Sub)
             Finally
                 J02GtOutputJobTests.DeleteVoucher(con)
+                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99931")
             End Try
         End Using
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
@@ -59,6 +64,7 @@ Public Class M2KsKessanshoJobTests
         Dim text As String = File.ReadAllText(printed(0))
         Assert.Contains("TextBox YakuinText1", text)
         Assert.Matches(New Regex(" KamokuName1: 普\s+通\s+預\s+金\r?\n(?:.*\r?\n)*?.* Kingaku: 110,000\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" KamokuName1: 仮\s+払\s+消\s+費\s+税\r?\n(?:.*\r?\n)*?.* Kingaku: 8,000\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" KamokuNameL1: 売\s+上\s+高\r?\n(?:.*\r?\n)*?.* KingakuL: 110,000\r?$", RegexOptions.Multiline), text)
     End Sub
 
