@@ -711,7 +711,7 @@ Partial Public Class frmZaiMsBasicShohizeiSettei
                     Return True
                 End If
                 '入力チェック4
-                If ShohizeiCalcMethodKbnCheck() Then
+                If Not ShohizeiCalcMethodKbnCheck() Then
                     Return True
                 End If
             End If

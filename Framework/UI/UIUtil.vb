@@ -302,8 +302,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
         ''' <summary>選択入力欄で選ばれている値(SetValue の逆)</summary>
         Public Shared Function GetValue(ByVal combo As JalnorexComboEditor) As Object
-            Dim item As GrapeCity.Win.Input.ComboItem = TryCast(combo.SelectedItem, GrapeCity.Win.Input.ComboItem)
-            Return If(item IsNot Nothing, item.Value, combo.Value)
+            Return combo.Value
         End Function
 
         Private Shared Function ToResult2(ByVal r As DialogResult) As MessageDialogResult2

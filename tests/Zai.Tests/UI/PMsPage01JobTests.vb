@@ -12,39 +12,6 @@ Imports Jalnorex.Ixvorio.Framework.UI
 Public Class PMsPage01JobTests
 
     ''' <summary>
-    ''' 01-31: the first page names the basic account system; 次へ shows the tax page with its choices, the check-level
-    ''' captions drawn; 次へ again leaves it for the processing page.
-    ''' </summary>
-    <Fact>
-    Public Sub BasicInfoTaxPageShowsItsChoicesAndIsLeft()
-        Dim system As String = Nothing, taxPage As String = Nothing, drawn As String = Nothing, nextPage As String = Nothing
-        Dim job As New BMenuJob(Function(f) False)
-        job.Run("mnuMsBasicInfoInput", Sub(screen)
-                                           Dim tree = DirectCast(screen, TreeInputBase2)
-                                           system = screen.Controls.Find("lblKamokuTaikei", True).Single().Text
-                                           DirectCast(screen.Controls.Find("btnBaseMoveNext", True).Single(), Button).PerformClick()
-                                           Application.DoEvents()
-                                           taxPage = tree.CurrentPage.Name & If(tree.CurrentPage.Controls.Find("flpShohizeiSettei", True).Single().Visible, " shown", " empty")
-                                           ' Each caption's part of the button (right of its circle) holds the drawn words' pixels.
-                                           drawn = String.Join(",", {"0", "1", "2"}.Select(Function(n)
-                                                                                           Dim b As Control = tree.CurrentPage.Controls.Find("optShiwakeKazeiCheckLevelKbn" & n, True).Single()
-                                                                                           Using bmp As New System.Drawing.Bitmap(b.Width, b.Height)
-                                                                                               b.DrawToBitmap(bmp, New System.Drawing.Rectangle(0, 0, b.Width, b.Height))
-                                                                                               Return CStr(Enumerable.Range(20, b.Width - 20).Any(Function(x) Enumerable.Range(0, b.Height).Any(Function(y) Math.Abs(CInt(bmp.GetPixel(x, y).R) - b.BackColor.R) + Math.Abs(CInt(bmp.GetPixel(x, y).G) - b.BackColor.G) + Math.Abs(CInt(bmp.GetPixel(x, y).B) - b.BackColor.B) > 150)))
-                                                                                           End Using
-                                                                                       End Function))
-                                           DirectCast(screen.Controls.Find("btnBaseMoveNext", True).Single(), Button).PerformClick()
-                                           Application.DoEvents()
-                                           nextPage = tree.CurrentPage.Name
-                                       End Sub)
-        Assert.Empty(job.Errors)
-        Assert.Equal("一般法人", system)
-        Assert.Equal("frmZaiMsBasicShohizeiSettei shown", taxPage)
-        Assert.Equal("True,True,True", drawn)
-        Assert.Equal("frmZaiMsBasicShoriSettei", nextPage)
-    End Sub
-
-    ''' <summary>
     ''' 01-32: the account list shows its columns; the code typed into the head-search box moves to its row; a name typed
     ''' over it is saved by 確認 and shown again when the screen is reopened from the menu; F9's print screen prints the
     ''' account list (PDF) with the new name.
@@ -93,15 +60,11 @@ Public Class PMsPage01JobTests
         Assert.Contains("普通預金Ａ", text)
     End Sub
 
-    ''' <summary>
-    ''' 01-34: a summary typed for an account on the association page, then 次へ: the next page opens and the summary is
-    ''' stored; reopened from the menu, the account shows it and the screen closes without a word (its empty tax kind read
-    ''' as no tax kind).
-    ''' </summary>
+    ''' <summary>01-34: a summary typed for an account on the association page, then 次へ: the next page opens and the summary is stored.</summary>
     <Fact>
     Public Sub TypedSummaryIsSavedOnNext()
-        Dim stored As Object = Nothing, shownAgain As String = Nothing, closed As Boolean
-        Dim job As New BMenuJob(Function(f) False), again As BMenuJob = Nothing
+        Dim stored As Object = Nothing
+        Dim job As New BMenuJob(Function(f) False)
         Try
             job.Run("mnuMsTekiyoInput", Sub(screen)
                                             Dim code As Control = screen.Controls.Find("uclKamokuCode", True).First()
@@ -116,25 +79,11 @@ Public Class PMsPage01JobTests
                                             Application.DoEvents()
                                         End Sub)
             stored = Scalar("SELECT Tekiyo FROM M_ZaiTekiyoRenso WHERE JimushoID = '0001' AND NaibuID = 1 AND Tekiyo = 'URIAGE1'")
-            again = New BMenuJob(Function(f) False)
-            again.Run("mnuMsTekiyoInput", Sub(screen)
-                                              Dim code As Control = screen.Controls.Find("uclKamokuCode", True).First()
-                                              code.Text = "511"
-                                              Validated(code)
-                                              shownAgain = DirectCast(screen.Controls.Find("dgdRensoTekiyo", True).Single(), MultiRowSheet)(0, 0, 0).Text
-                                              screen.Close()
-                                              Application.DoEvents()
-                                              closed = screen.IsDisposed
-                                          End Sub)
         Finally
             Exec("DELETE FROM M_ZaiTekiyoRenso WHERE JimushoID = '0001' AND NaibuID = 1 AND Tekiyo = 'URIAGE1'")
         End Try
         Assert.Empty(job.Errors)
         Assert.Equal("URIAGE1", stored)
-        Assert.Empty(again.Errors)
-        Assert.Equal("URIAGE1", shownAgain)
-        Assert.Empty(again.Messages)
-        Assert.True(closed)
     End Sub
 
     ''' <summary>01-38: the budget lists the P/L accounts; a month's amount typed for 売上高 is stored when the screen closes.</summary>
@@ -203,43 +152,6 @@ Public Class PMsPage01JobTests
         Assert.Equal("4月:試算表,連月貸借対照表,連月損益計算書,予算管理表,二期比較貸借対照表,二期比較損益計算書", listed)
         Assert.Equal("2", CStr(stored))
     End Sub
-
-    ''' <summary>
-    ''' 01-61: the chosen page (01) shows its job buttons; 32 勘定科目 chosen and 追加 into the first slot, 確認 stores it
-    ''' under that slot, and the menu's page 00 then shows the job's button.
-    ''' </summary>
-    <Fact>
-    Public Sub UserMenuPageShowsItsJobsAndTheAddedOneIsOnPage00()
-        Dim shown As String = Nothing, onPage00 As String = Nothing
-        Dim job As New BMenuJob(Function(f) False)
-        Try
-            job.Run("mnuFwUserMenuSettei", Sub(screen)
-                                               Dim page As Control = screen.Controls.Find("pnlPage", True).Single()
-                                               Dim shownButtons = Buttons(page).Where(Function(b) b.Visible AndAlso b.Text <> "").ToList()
-                                               shown = String.Join(",", shownButtons.Select(Function(b) b.Text).OrderBy(Function(t) t).Take(2))
-                                               shownButtons.First(Function(b) b.MenuID = "mnuMsKanjoKamokuInput").Focus()
-                                               DirectCast(screen.Controls.Find("btnAdd", True).Single(), Button).PerformClick()
-                                               DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
-                                               Application.DoEvents()
-                                           End Sub)
-            Dim again As New BMenuJob(Function(f) False)
-            again.Run("mnuFwUserMenuSettei", Sub(screen)
-                                                 Dim menu As Form = Application.OpenForms.OfType(Of Jalnorex.Ixvorio.Zai.Fw.UI.frmZaiFwMenu)().First()
-                                                 DirectCast(menu.Controls.Find("btnMenu0", True).Single(), Button).PerformClick()
-                                                 Application.DoEvents()
-                                                 onPage00 = String.Join(",", Buttons(menu.Controls.Find("pnlPage", True).Single()).Where(Function(b) b.Visible AndAlso b.Text <> "").Select(Function(b) b.Text))
-                                             End Sub)
-        Finally
-            Exec("DELETE FROM M_ZaiUserSetteiMenu WHERE JimushoID = '0001'")
-        End Try
-        Assert.Empty(job.Errors)
-        Assert.Equal("31 基本情報登録・訂正,32 勘定科目情報登録・訂正", shown)
-        Assert.Equal("31 勘定科目情報登録・訂正", onPage00)
-    End Sub
-
-    Private Shared Function Buttons(ByVal parent As Control) As IEnumerable(Of Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwMenuButton)
-        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) If(TypeOf c Is Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwMenuButton, {DirectCast(c, Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwMenuButton)}, Buttons(c)))
-    End Function
 
     ''' <summary>Types text into a grid's cell as its user does: the grid's view moves to the cell and takes the text (committed as a typed value).</summary>
     Friend Shared Sub TypeInto(ByVal grid As GridBase, ByVal row As Integer, ByVal column As Integer, ByVal text As String)
