@@ -61,7 +61,7 @@ Partial Public Class frmZaiKsCSVKessanshoMappingInput
     ''' <summary>
     ''' シートに設定されたヒントラベルが適用されているRange
     ''' </summary>
-    Private sheetTipLabel_Range As Range
+    Private sheetTipLabel_Range As New Range()
 
     ''' <summary>
     ''' 検索前の検索条件
