@@ -194,7 +194,7 @@ Public Class frmZaiFwInnerShiwakeGuide
     ''' <remarks></remarks>
     Public Sub ChangeKomonsakiGuide(ByVal Usercontext As Framework.Data.UserContextData)
         '月数拡張にセット
-        UserContext = Usercontext
+        Me.UserContext = Usercontext
         'ガイドDS作成
         GetDBtoGuideData()
         DisplayGuide()
