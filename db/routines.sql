@@ -3449,7 +3449,8 @@ GO
 
 -- UP_ZaiSpHonshitenMerge: merges the journals of the branch clients (@MergeNaibuID, a comma-separated list of NaibuIDs of the
 -- office) into the client: each live voucher of a branch dated in the months @FromMonth-@ToMonth of the client's year @KiKbn
--- (UF_ZaiFwGetTsukiInfo of the client; month 13 the settlement vouchers) is added to the client's journal with the next
+-- (calendar months, Tsuki, as the screen's month boxes hold them: the year's months of UF_ZaiFwGetTsukiInfo of the client
+-- from the first one's Tsukisu to the second one's; month 13 the settlement vouchers) is added to the client's journal with the next
 -- serial numbers, its accounts, sub-accounts and departments taken by code (KamokuCode, HojoCode, BumonCode) among the
 -- client's own; a voucher with an account the client lacks is left out, and so are internal transactions
 -- (NaibuTorihikiKbn 1) when @NaibuTorihikiKbn is 1. The voucher numbers are kept, or cleared to 0 when @IsDenpyoNoReset is
@@ -3477,8 +3478,10 @@ SELECT @JimushoID, @NaibuID,
        KashiK.KamokuNaibuID, ISNULL(KashiH.HojoNaibuID, 0), ISNULL(KashiB.BumonNaibuID, 0),
        D.DeleteKbn, D.KessanKbn, D.NaibuTorihikiKbn, D.InputSortNumber, D.DenpyoDate, D.KariKingaku, D.KariHasseigaku, D.KariKariUkeShohizei, D.KariKariBaraiShohizei, D.KariInputKbn, D.KariZeiritsuKbn, D.KariKazeiKbn, D.KariSeikyuKbn, D.KashiKingaku, D.KashiHasseigaku, D.KashiKariUkeShohizei, D.KashiKariBaraiShohizei, D.KashiInputKbn, D.KashiZeiritsuKbn, D.KashiKazeiKbn, D.KashiSeikyuKbn, D.Kingaku, D.Tekiyo, D.InputStyleKbn, D.ModeKbn, D.TokureiName, D.IsZeigakuOverWrite, D.IsZeigakuDenpyoOmit, @UserID, GETDATE()
   FROM M_ZaiShiwakeDenpyo AS D
+  JOIN UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS TF ON TF.KiKbn = CAST(@KiKbn AS int) AND TF.Tsuki = @FromMonth
+  JOIN UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS TT ON TT.KiKbn = CAST(@KiKbn AS int) AND TT.Tsuki = @ToMonth
   JOIN UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS T
-    ON T.KiKbn = CAST(@KiKbn AS int) AND T.Tsukisu BETWEEN @FromMonth AND @ToMonth
+    ON T.KiKbn = CAST(@KiKbn AS int) AND T.Tsukisu BETWEEN TF.Tsukisu AND TT.Tsukisu
    AND CAST(D.DenpyoDate AS datetime) BETWEEN T.KikanFrom AND T.KikanTo
    AND ((T.Tsukisu = 13 AND D.KessanKbn = '2') OR (T.Tsukisu <> 13 AND ISNULL(D.KessanKbn, '0') <> '2'))
   JOIN M_ZaiKanjoKamoku AS SKariK ON SKariK.JimushoID = D.JimushoID AND SKariK.NaibuID = D.NaibuID AND SKariK.KamokuNaibuID = D.KariKamokuNaibuID

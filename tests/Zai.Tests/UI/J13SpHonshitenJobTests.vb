@@ -1,4 +1,6 @@
+Imports System.Data.SqlClient
 Imports GrapeCity.Win.ElTabelle
+Imports Jalnorex.Ixvorio.Framework.DataAccess
 
 ''' <summary>
 ''' 13-31 本支店合併 pressed on its own menu button, with the seed's second client, the branch 1002.
@@ -8,11 +10,13 @@ Public Class J13SpHonshitenJobTests
 
     ''' <summary>
     ''' 顧問先追加 lists the branch 1002 in the client-select dialog; 全選択 and 確定 put it into 合併する顧問先 with its
-    ''' fiscal year.
+    ''' fiscal year; with the months 4 to 4 typed, F10 開始 (answered Yes) merges the branch's April voucher into the
+    ''' client's journal and says 処理が終了しました。
     ''' </summary>
     <Fact>
-    Public Sub TheBranchIsListedAndAddedToTheClientsToMerge()
+    Public Sub TheBranchIsListedAddedAndItsVoucherMerged()
         Dim listed As String = Nothing, added As String = Nothing
+        Dim merged As Object
         Dim job As New BMenuJob(Function(f)
                                     If f.Name <> "frmZaiSpKomonsakiSelect" Then Return False
                                     Dim list = DirectCast(f.Controls.Find("shtKomonsakiList", True).Single(), Sheet)
@@ -21,15 +25,36 @@ Public Class J13SpHonshitenJobTests
                                     BMenuJob.Press(f, 10)
                                     Return True
                                 End Function)
-        job.Run("mnuSpHonshiten", Sub(screen)
-                                      DirectCast(screen.Controls.Find("btnAdd", True).Single(), Button).PerformClick()
-                                      Application.DoEvents()
-                                      Dim merged = DirectCast(screen.Controls.Find("dgdCmmKomonsakiInfo", True).Single(), MultiRowSheet)
-                                      If merged.MaxMRows > 0 Then added = merged(0, 0, 0).Text & " " & merged(0, 1, 0).Text & " " & merged(0, 2, 0).Text
-                                  End Sub)
-        Assert.True(job.Errors.Count = 0 AndAlso job.Messages.Count = 0, String.Join(" | ", job.Errors.Concat(job.Messages)))
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Using cmd As New SqlCommand("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 2, 1, 0, '0', @p0, 1, 3131, 5, 3131, 3131)", con)
+                cmd.Parameters.AddWithValue("@p0", New Date(2026, 4, 17))
+                cmd.ExecuteNonQuery()
+            End Using
+            Try
+                job.Run("mnuSpHonshiten", Sub(screen)
+                                              DirectCast(screen.Controls.Find("btnAdd", True).Single(), Button).PerformClick()
+                                              Application.DoEvents()
+                                              Dim list = DirectCast(screen.Controls.Find("dgdCmmKomonsakiInfo", True).Single(), MultiRowSheet)
+                                              If list.MaxMRows > 0 Then added = list(0, 0, 0).Text & " " & list(0, 1, 0).Text & " " & list(0, 2, 0).Text
+                                              For Each name As String In {"uclFromMonth", "uclToMonth"}
+                                                  J02SwJobTests.TypeInto(screen.Controls.Find(name, True).Single().Controls.Find("txtTsukiAppoint", True).Single(), "4")
+                                              Next
+                                              BMenuJob.Press(screen, 10)
+                                          End Sub)
+                merged = New SqlCommand("SELECT COUNT(*) FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND Kingaku = 3131", con).ExecuteScalar()
+            Finally
+                For Each sql As String In {"DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND Kingaku = 3131",
+                                           "DELETE FROM M_ZaiHonshitenGappeiKomonsaki WHERE JimushoID = '0001' AND NaibuID = 1"}
+                    Call New SqlCommand(sql, con).ExecuteNonQuery()
+                Next
+            End Try
+        End Using
+        Assert.True(job.Errors.Count = 0, String.Join(" | ", job.Errors.Concat(job.Messages)))
         Assert.Equal("1002 大阪支店", listed)
         Assert.Equal("1002 大阪支店 R 8. 4. 1～R 9. 3.31", added)
+        Assert.True(job.Messages.Count = 2 AndAlso job.Messages(0).Contains("本支店合併を開始します。") AndAlso job.Messages(1).Contains("処理が終了しました。"), String.Join(" | ", job.Messages))
+        Assert.Equal(1, CInt(merged))
     End Sub
 
 End Class
