@@ -155,8 +155,7 @@ Friend Class ZaiSwShiwakeInputDataUpdateProgressControl
         thread.ApartmentState = System.Threading.ApartmentState.MTA
         thread.Start()
         ' Blocks until the progress form raises Activated, so form is assigned and shown
-        ' before Show returns. If the form never activates, the caller waits here
-        ' indefinitely.
+        ' before Show returns.
         startEvent.WaitOne()
     End Sub
 
@@ -172,8 +171,10 @@ Friend Class ZaiSwShiwakeInputDataUpdateProgressControl
         ' フォーム生成
         form = New frmDataUpdateProgress
         ' The handler must be attached before ShowDialog, or the first activation that
-        ' releases Show would be missed.
+        ' releases Show would be missed. Shown releases it too, where the platform gives the
+        ' form no activation (Mono under X without a window manager).
         AddHandler form.Activated, New EventHandler(AddressOf form_Activated)
+        AddHandler form.Shown, New EventHandler(AddressOf form_Activated)
 
         ' フォームの設定
         form.Minimum = _minimum
