@@ -756,11 +756,12 @@ Namespace GrapeCity.Win.Input
         Private ReadOnly m_Targets As New List(Of Control)()
 
         ''' <summary>Whether typing into a control reports its reading through ResultString
-        ''' (the reading is the confirmed text itself here, as no IME reading is at hand)</summary>
+        ''' (the reading is the confirmed characters themselves here, as no IME reading is at hand)</summary>
         Public Sub SetCausesImeEvent(ByVal control As Control, ByVal value As Boolean)
             If control Is Nothing Then Return
             If value AndAlso Not m_Targets.Contains(control) Then
                 m_Targets.Add(control)
+                m_Texts(control) = control.Text
                 AddHandler control.TextChanged, AddressOf Target_TextChanged
             ElseIf Not value AndAlso m_Targets.Remove(control) Then
                 RemoveHandler control.TextChanged, AddressOf Target_TextChanged
@@ -778,9 +779,26 @@ Namespace GrapeCity.Win.Input
             Return m_Targets.Contains(control)
         End Function
 
+        Private ReadOnly m_Texts As New Dictionary(Of Control, String)()
+
+        ''' <summary>Each change reports the characters it put in (its callers add each result to the reading), not the whole text again</summary>
         Private Sub Target_TextChanged(sender As Object, e As EventArgs)
             Dim c As Control = DirectCast(sender, Control)
-            If c.Focused Then OnResultString(sender, c.Text)
+            Dim before As String = Nothing
+            m_Texts.TryGetValue(c, before)
+            before = If(before, "")
+            Dim now As String = c.Text
+            m_Texts(c) = now
+            If Not c.Focused Then Return
+            Dim head As Integer = 0
+            While head < before.Length AndAlso head < now.Length AndAlso before(head) = now(head)
+                head += 1
+            End While
+            Dim tail As Integer = 0
+            While tail < before.Length - head AndAlso tail < now.Length - head AndAlso before(before.Length - 1 - tail) = now(now.Length - 1 - tail)
+                tail += 1
+            End While
+            If now.Length - head - tail > 0 Then OnResultString(sender, now.Substring(head, now.Length - head - tail))
         End Sub
     End Class
 

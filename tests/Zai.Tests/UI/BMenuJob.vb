@@ -167,6 +167,31 @@ Friend Class BMenuJob
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Types text into a box key by key, as the keyboard does: each character reaches the box as its own WM_CHAR message.</summary>
+    Public Shared Sub Type(box As Control, text As String)
+        box.Focus()
+        Dim wndProc As MethodInfo = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+        For Each ch As Char In text
+            wndProc.Invoke(box, New Object() {Message.Create(box.Handle, &H102, New IntPtr(AscW(ch)), IntPtr.Zero)})
+            Application.DoEvents()
+        Next
+    End Sub
+
+    ''' <summary>The grid's own view (the control the user sees and clicks).</summary>
+    Public Shared Function GridView(grid As Control) As DataGridView
+        Return DirectCast(GetType(GrapeCity.Win.ElTabelle.GridBase).GetProperty("View", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(grid), DataGridView)
+    End Function
+
+    ''' <summary>Clicks the middle of a grid cell with the left mouse button (a press and a release over the cell).</summary>
+    Public Shared Sub Click(grid As Control, column As Integer, row As Integer)
+        Dim view As DataGridView = GridView(grid)
+        Dim cell As System.Drawing.Rectangle = view.GetCellDisplayRectangle(column, row, False)
+        Dim at As New MouseEventArgs(MouseButtons.Left, 1, cell.X + cell.Width \ 2, cell.Y + cell.Height \ 2, 0)
+        GetType(DataGridView).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(view, New Object() {at})
+        GetType(DataGridView).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(view, New Object() {at})
+        Application.DoEvents()
+    End Sub
+
     Private Shared Function FunctionBar(parent As Control) As JalnorexFunctionControl
         For Each c As Control In parent.Controls
             Dim bar As JalnorexFunctionControl = If(TryCast(c, JalnorexFunctionControl), FunctionBar(c))

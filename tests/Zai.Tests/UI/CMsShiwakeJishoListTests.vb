@@ -59,4 +59,29 @@ Public Class CMsShiwakeJishoListTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' 01-36: 設定 clicked on the list's first line opens the dictionary entry screen; "abc" typed key by key into its name
+    ''' (仕訳辞書名) and Tab: the name and its reading (フリガナ) each show "abc" once, as typed.
+    ''' </summary>
+    <Fact>
+    Public Sub ANameTypedKeyByKeyShowsOnceAsItsReading()
+        Dim name As String = Nothing, reading As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuMsShiwakeJishoList", Sub(frm)
+                                             BMenuJob.Click(frm.Controls.Find("dgdShiwakeJisho", True)(0), 3, 0)
+                                             Dim entry As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "frmZaiMsShiwakeJishoZaimu2Input" AndAlso Not f.IsDisposed)
+                                             If entry Is Nothing Then Return
+                                             Dim box As Control = entry.Controls.Find("txtTorihikiTekiyoName", True)(0)
+                                             BMenuJob.Type(box, "abc")
+                                             GetType(Control).GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, New Object() {Keys.Tab})
+                                             Application.DoEvents()
+                                             name = box.Text
+                                             reading = entry.Controls.Find("txtTorihikiTekiyoNameFurigana", True)(0).Text
+                                             entry.Close()
+                                             Application.DoEvents()
+                                         End Sub)
+        Assert.Empty(job.Errors)
+        Assert.Equal("name abc, reading abc", "name " & name & ", reading " & reading)
+    End Sub
+
 End Class
