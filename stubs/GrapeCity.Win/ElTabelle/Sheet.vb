@@ -369,6 +369,23 @@ Namespace GrapeCity.Win.ElTabelle
             Return c IsNot Nothing AndAlso c.Value IsNot Nothing AndAlso Not IsDBNull(c.Value) AndAlso CStr(c.Value) <> "" AndAlso CBool(c.Value)
         End Function
 
+        ''' <summary>A check box cell is drawn as a check box: its mark as text in the selection's colours reads the other way (a white ■ on blue looks like □)</summary>
+        Private Sub View_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs) Handles View.CellPainting
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse Not TypeOf EditorAt(e.RowIndex, e.ColumnIndex) Is Editors.CheckBoxEditor Then Return
+            Dim c As Cell = FindCell(e.RowIndex, e.ColumnIndex)
+            Dim selected As Boolean = (e.State And DataGridViewElementStates.Selected) <> 0
+            Using back As New SolidBrush(If(selected, e.CellStyle.SelectionBackColor, e.CellStyle.BackColor)), line As New Pen(View.GridColor)
+                e.Graphics.FillRectangle(back, e.CellBounds)
+                e.Graphics.DrawLine(line, e.CellBounds.Left, e.CellBounds.Bottom - 1, e.CellBounds.Right - 1, e.CellBounds.Bottom - 1)
+                e.Graphics.DrawLine(line, e.CellBounds.Right - 1, e.CellBounds.Top, e.CellBounds.Right - 1, e.CellBounds.Bottom - 1)
+            End Using
+            Dim size As Integer = Math.Max(1, Math.Min(13, e.CellBounds.Height - 4))
+            Dim left As Integer = If(e.CellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter, e.CellBounds.Left + (e.CellBounds.Width - size) \ 2, e.CellBounds.Left + 3)
+            Dim state As ButtonState = ButtonState.Flat Or If(IsChecked(c), ButtonState.Checked, ButtonState.Normal) Or If(c IsNot Nothing AndAlso Not c.Enabled, ButtonState.Inactive, ButtonState.Normal)
+            ControlPaint.DrawCheckBox(e.Graphics, New Rectangle(left, e.CellBounds.Top + (e.CellBounds.Height - size) \ 2, size, size), state)
+            e.Handled = True
+        End Sub
+
         Private Sub View_CellValuePushed(sender As Object, e As DataGridViewCellValueEventArgs) Handles View.CellValuePushed
             Dim c As Cell = GetCell(e.RowIndex, e.ColumnIndex)
             Dim s As String = If(e.Value Is Nothing, "", e.Value.ToString())

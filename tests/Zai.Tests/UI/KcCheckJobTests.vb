@@ -45,12 +45,13 @@ Public Class KcCheckJobTests
 
     ''' <summary>
     ''' 10-41 仕訳エラーチェック: a pattern as its setting screen stores it (amounts 100,000 to 999,999,999, the rest left as
-    ''' the screen clears it), its 実行 ticked in the pattern grid, 当期 4/1 to 4/30 typed and F10 開始: the error list shows the
+    ''' the screen clears it), its 実行 clicked in the pattern grid (the cell then shows a tick), 当期 4/1 to 4/30 typed and F10 開始: the error list shows the
     ''' April sale of 110,000 under the pattern (voucher number and amount), not the 50,000 one, and counts one voucher.
     ''' </summary>
     <Fact>
     Public Sub F10ListsTheVoucherOfTheTickedPattern()
         Dim total As String = Nothing, pattern As String = Nothing
+        Dim ticked As Boolean
         Dim rows As New List(Of String)()
         Dim job As New BMenuJob(Function(f) False)
         Try
@@ -67,9 +68,9 @@ Public Class KcCheckJobTests
                                    "VALUES ('0001', 1, 1, '0', N'高額', -1, -1, -1, -1, '0', -1, -1, -1, -1, '0', 100000, 999999999, '', '', '', '0', '0', " &
                                    "'0', '0', '0', '0', '', '0', '0', -1, -1, '0', '0', '', 0, 0, '', '0', '0', '0', '', 'zai01', '2026-04-01')")
             job.Run("mnuKcShiwakeErrorCheckShiji", Sub(screen)
-                                                       Dim view = DirectCast(GetType(GridBase).GetProperty("View", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(screen.Controls.Find("shtSearchPattern", True).Single()), DataGridView)
-                                                       view.CurrentCell = view(0, 0)
-                                                       GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view, New Object() {New DataGridViewCellEventArgs(0, 0)})
+                                                       Dim sheet As Control = screen.Controls.Find("shtSearchPattern", True).Single()
+                                                       BMenuJob.Click(sheet, 0, 0)
+                                                       ticked = ShowsTick(BMenuJob.GridView(sheet), 0, 0)
                                                        For Each box In {"txtFromCheckKikanMonth:4", "txtFromCheckKikanDay:1", "txtToCheckKikanMonth:4", "txtToCheckKikanDay:30"}
                                                            CObj(screen.Controls.Find(box.Split(":"c)(0), True).Single()).Value = CInt(box.Split(":"c)(1))
                                                        Next
@@ -90,7 +91,25 @@ Public Class KcCheckJobTests
             PMsPage01JobTests.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (99321, 99322)")
         End Try
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.True(ticked, "the clicked 実行 cell doesn't show a tick")
         Assert.Equal("高額 1: 901:110000", pattern & " " & total & ": " & String.Join(" ", rows))
     End Sub
+
+    ''' <summary>Whether the cell, as the view paints it, shows a tick: dark marks inside its check box (an empty box has none)</summary>
+    Private Shared Function ShowsTick(view As DataGridView, column As Integer, row As Integer) As Boolean
+        Dim cell As System.Drawing.Rectangle = view.GetCellDisplayRectangle(column, row, False)
+        Using picture As New System.Drawing.Bitmap(view.Width, view.Height)
+            view.DrawToBitmap(picture, New System.Drawing.Rectangle(0, 0, view.Width, view.Height))
+            Dim size As Integer = Math.Min(13, cell.Height - 4)
+            Dim top As Integer = cell.Y + (cell.Height - size) \ 2
+            For x As Integer = cell.X + 6 To cell.X + size
+                For y As Integer = top + 3 To top + size - 3
+                    Dim p As System.Drawing.Color = picture.GetPixel(x, y)
+                    If p.R < 100 AndAlso p.G < 100 AndAlso p.B < 100 Then Return True
+                Next
+            Next
+        End Using
+        Return False
+    End Function
 
 End Class
