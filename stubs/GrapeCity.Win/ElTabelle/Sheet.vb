@@ -289,6 +289,11 @@ Namespace GrapeCity.Win.ElTabelle
             Finally
                 m_Laying = False
             End Try
+            If m_PendingRow >= 0 Then
+                Dim row As Integer = m_PendingRow
+                m_PendingRow = -1
+                MoveTo(row, m_PendingColumn)
+            End If
         End Sub
 
         Private Sub LayoutView()
@@ -611,7 +616,13 @@ Namespace GrapeCity.Win.ElTabelle
         ''' <summary>Makes a view cell the current one</summary>
         Protected Sub MoveTo(ByVal row As Integer, ByVal column As Integer)
             ApplyLayout()
-            If row < 0 OrElse column < 0 OrElse row >= View.RowCount OrElse column >= View.ColumnCount Then Return
+            m_PendingRow = -1
+            If row < 0 OrElse column < 0 Then Return
+            If row >= View.RowCount OrElse column >= View.ColumnCount Then
+                ' a cell of rows the caller is filling with Redraw off is made current once they are laid out
+                If m_Initializing OrElse Not m_Redraw Then m_PendingRow = row : m_PendingColumn = column
+                Return
+            End If
             If Not View.Rows(row).Visible OrElse Not View.Columns(column).Visible Then Return
             m_Moving = True
             Try
@@ -624,6 +635,7 @@ Namespace GrapeCity.Win.ElTabelle
         End Sub
 
         Private m_Leaving As Boolean
+        Private m_PendingRow As Integer = -1, m_PendingColumn As Integer
 
         Protected ReadOnly Property CurrentRow As Integer
             Get
