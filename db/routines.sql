@@ -3514,7 +3514,8 @@ GO
 
 
 -- UP_ZaiFw2DenpyoSearch: the voucher search, in the columns of C_ZaiShiwakeSearchKekkaInfo (the voucher's columns, and the
--- codes and names of the accounts, sub-accounts, departments, tax categories (whether taxable, whether billing) and rates of both sides, and the voucher's
+-- codes and names of the accounts, sub-accounts, departments, tax categories (whether taxable, whether billing), input kinds
+-- (M_ZaiKbnNameInfo 1) and rates of both sides, and the voucher's
 -- year and month KiKbn/Tsukisu in the current year's months, 13 for a settlement voucher, as 031 ZaiFw2DenpyoSearchLogic
 -- sets them for its other searches; 084 ZaiSwCheckListOutputCreateLogic reads them). Conditions, each left
 -- out when not given (0, -1, '' or NULL): the dates @DenpyoDateYear/Month/DayFrom-To (month 13, the settlement month, on the
@@ -3558,6 +3559,7 @@ SELECT D.JimushoID, D.NaibuID, D.SerialNumber, D.DeleteKbn, D.KessanKbn, D.Naibu
        KariC.HyojiName2 AS KariKazeiKbnName2,
        KariC.HyojiName3 AS KariKazeiKbnName3,
        KariC.KazeiYukoKbn AS KariKazeiYukoKbn, KariC.SeikyuYukoKbn AS KariSeikyuYukoKbn,
+       KariN.KbnNameItemName1 AS KariInputKbnName1, KariN.KbnNameItemName2 AS KariInputKbnName2, KariN.KbnNameItemName3 AS KariInputKbnName3,
        KariZ.Zeiritsu AS KariZeiritsu,
        KariZ.ZeiritsuName AS KariZeiritsuName,
        KashiK.KamokuCode AS KashiKamokuCode,
@@ -3573,6 +3575,7 @@ SELECT D.JimushoID, D.NaibuID, D.SerialNumber, D.DeleteKbn, D.KessanKbn, D.Naibu
        KashiC.HyojiName2 AS KashiKazeiKbnName2,
        KashiC.HyojiName3 AS KashiKazeiKbnName3,
        KashiC.KazeiYukoKbn AS KashiKazeiYukoKbn, KashiC.SeikyuYukoKbn AS KashiSeikyuYukoKbn,
+       KashiN.KbnNameItemName1 AS KashiInputKbnName1, KashiN.KbnNameItemName2 AS KashiInputKbnName2, KashiN.KbnNameItemName3 AS KashiInputKbnName3,
        KashiZ.Zeiritsu AS KashiZeiritsu,
        KashiZ.ZeiritsuName AS KashiZeiritsuName,
        T.KiKbn AS KiKbn,
@@ -3584,11 +3587,13 @@ SELECT D.JimushoID, D.NaibuID, D.SerialNumber, D.DeleteKbn, D.KessanKbn, D.Naibu
   LEFT JOIN M_ZaiHojoKamoku AS KariH ON KariH.JimushoID = D.JimushoID AND KariH.NaibuID = D.NaibuID AND KariH.KamokuNaibuID = D.KariKamokuNaibuID AND KariH.HojoNaibuID = D.KariHojoNaibuID
   LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS KariB ON KariB.JimushoID = D.JimushoID AND KariB.NaibuID = D.NaibuID AND KariB.BumonNaibuID = D.KariBumonNaibuID
   LEFT JOIN M_ZaiKazeiKbn AS KariC ON KariC.JimushoID = D.JimushoID AND KariC.NaibuID = D.NaibuID AND KariC.KazeiKbn = D.KariKazeiKbn
+  LEFT JOIN M_ZaiKbnNameInfo AS KariN ON KariN.JimushoID = D.JimushoID AND KariN.KbnNameID = 1 AND KariN.KbnNameItemID = D.KariInputKbn
   LEFT JOIN M_ZaiZeiritsu AS KariZ ON KariZ.JimushoID = D.JimushoID AND KariZ.ZeiritsuKbn = D.KariZeiritsuKbn AND CAST(D.DenpyoDate AS datetime) BETWEEN KariZ.ZeiritsuTekiyoKikanFrom AND KariZ.ZeiritsuTekiyoKikanTo
   LEFT JOIN M_ZaiKanjoKamoku AS KashiK ON KashiK.JimushoID = D.JimushoID AND KashiK.NaibuID = D.NaibuID AND KashiK.KamokuNaibuID = D.KashiKamokuNaibuID
   LEFT JOIN M_ZaiHojoKamoku AS KashiH ON KashiH.JimushoID = D.JimushoID AND KashiH.NaibuID = D.NaibuID AND KashiH.KamokuNaibuID = D.KashiKamokuNaibuID AND KashiH.HojoNaibuID = D.KashiHojoNaibuID
   LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS KashiB ON KashiB.JimushoID = D.JimushoID AND KashiB.NaibuID = D.NaibuID AND KashiB.BumonNaibuID = D.KashiBumonNaibuID
   LEFT JOIN M_ZaiKazeiKbn AS KashiC ON KashiC.JimushoID = D.JimushoID AND KashiC.NaibuID = D.NaibuID AND KashiC.KazeiKbn = D.KashiKazeiKbn
+  LEFT JOIN M_ZaiKbnNameInfo AS KashiN ON KashiN.JimushoID = D.JimushoID AND KashiN.KbnNameID = 1 AND KashiN.KbnNameItemID = D.KashiInputKbn
   LEFT JOIN M_ZaiZeiritsu AS KashiZ ON KashiZ.JimushoID = D.JimushoID AND KashiZ.ZeiritsuKbn = D.KashiZeiritsuKbn AND CAST(D.DenpyoDate AS datetime) BETWEEN KashiZ.ZeiritsuTekiyoKikanFrom AND KashiZ.ZeiritsuTekiyoKikanTo
  WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID
    AND (ISNULL(@DeleteKbn, '') NOT IN ('0', '2') OR D.DeleteKbn = CASE @DeleteKbn WHEN '2' THEN 1 ELSE 0 END)

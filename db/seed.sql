@@ -376,12 +376,13 @@ INSERT INTO M_ZaiShikinGuriName (JimushoID, ShikinGuriCode, GyoshuKbn, ShikinGur
 INSERT INTO M_ZaiShikinGuriName (JimushoID, ShikinGuriCode, GyoshuKbn, ShikinGuriName, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'03', N'0', N'諸経費支払', N'zai01', N'2026-04-01');
 
 -- the account master's choices (003 frmZaiMsKanjoKamokuInput / HojoKamokuInput / tekiyo screens show KbnNameItemName1 and
--- store KbnNameItemID): input kind (KbnNameID 1: codes and names of 003 frmZaiMsShiwakeJishoZaimu2Input.vb:137-144),
+-- store KbnNameItemID): input kind (KbnNameID 1: codes and names of 003 frmZaiMsShiwakeJishoZaimu2Input.vb:137-144; its
+-- one- and two-character names (054 ZaiFwShohizeiKbnLogic.GetInputKbnName: Name2, Name3) are read by 02-31 and 02-35),
 -- rate-change kind (KbnNameID 2: codes '0'/'1' of 031 ZaiFw2ShohizeiKbnLogic.vb:1247; no name stands in the code, so each
 -- shows its code), account-guide display (KbnNameID 4: codes and names of 003 frmZaiMsKanjoKamokuGenponInput.vb:42-58)
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'1', N'0', N'税外', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'1', N'1', N'税抜き', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'1', N'2', N'税込み', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, KbnNameItemName3, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'1', N'0', N'税外', N'外', N'税外', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, KbnNameItemName3, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'1', N'1', N'税抜き', N'抜', N'税抜', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, KbnNameItemName3, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'1', N'2', N'税込み', N'込', N'税込', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'2', N'0', N'0', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'2', N'1', N'1', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'4', N'0', N'主要', N'zai01', N'2026-04-01');

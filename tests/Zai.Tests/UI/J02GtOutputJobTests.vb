@@ -15,11 +15,11 @@ Public Class J02GtOutputJobTests
     Private Const SerialNumber As Integer = 99021
 
     ''' <summary>Presses the job's button, types April to April, chooses PDF and presses F9; the printed report's text.</summary>
-    Friend Shared Function Print(menuID As String, reportClass As String, Optional months As String = "uclFromMonth uclToMonth", Optional more As Action(Of Form) = Nothing) As (Errors As List(Of String), Messages As List(Of String), Text As String)
+    Friend Shared Function Print(menuID As String, reportClass As String, Optional months As String = "uclFromMonth uclToMonth", Optional more As Action(Of Form) = Nothing, Optional answer As Func(Of Form, Boolean) = Nothing) As (Errors As List(Of String), Messages As List(Of String), Text As String)
         Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
         Directory.CreateDirectory(dir)
         Dim before = Directory.GetFiles(dir)
-        Dim job As New BMenuJob(Function(f) False)
+        Dim job As New BMenuJob(If(answer, Function(f) False))
         Using con As SqlConnection = Connection.Create("Pap05DB")
             con.Open()
             Try
@@ -87,13 +87,37 @@ Public Class J02GtOutputJobTests
         Assert.Contains("110,000", result.Text)
     End Sub
 
-    ''' <summary>02-35: the check list prints the voucher's credit side with its tax category and 10% rate.</summary>
+    ''' <summary>
+    ''' 02-35: the check list prints the voucher's credit side with its input kind's short name, tax category and 10% rate;
+    ''' with 出力する chosen for the tax's lower line on its 出力様式 (F6), the amount and below it the tax in brackets.
+    ''' </summary>
     <Fact>
     Public Sub CheckListPrintsTheCreditSidesTaxCategoryAndRate()
-        Dim result = Print("mnuSwCheckListOutput", "ZaiSwCheckListStandardOutputEdit", "uclOutputFromMonth uclOutputToMonth")
+        Dim chose As Boolean
+        Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
+        Try
+            result = Print("mnuSwCheckListOutput", "ZaiSwCheckListStandardOutputEdit", "uclOutputFromMonth uclOutputToMonth",
+                           Sub(screen) BMenuJob.Press(screen, 6),
+                           Function(f)
+                               Dim output = f.Controls.Find("optZeigakuGedanOutput2", True)
+                               If output.Length = 0 Then Return False
+                               DirectCast(output(0), RadioButton).Checked = True
+                               chose = True
+                               BMenuJob.Press(f, 12)
+                               Return True
+                           End Function)
+        Finally
+            Using con As SqlConnection = Connection.Create("Pap05DB")
+                con.Open()
+                Exec(con, "UPDATE M_ZaiOutputStyle SET CheckListZeigakuGedanOutputKbn = NULL WHERE JimushoID = '0001' AND NaibuID = 1")
+            End Using
+        End Try
+        Assert.True(chose, "出力様式 showed no choice for the tax's lower line")
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
         Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
-        Assert.Contains("TextBox Kingaku: 110,000", result.Text)
+        Assert.Contains("TextBox KingakuU: 110,000", result.Text)
+        Assert.Contains("TextBox Shohizeigaku: (11,000)", result.Text)
+        Assert.Contains("TextBox KashiInputKbn: 税抜", result.Text)
         Assert.Contains("TextBox KashiKazeiKbn: 10", result.Text)
         Assert.Contains("TextBox KashiZeiritsuKbn: 10.00%", result.Text)
     End Sub
