@@ -1,7 +1,7 @@
 Imports Jalnorex.Ixvorio.Zai.Fw.UI
 
 ''' <summary>
-''' Page 13 (特別処理) jobs pressed on their own menu buttons: the account-system change (62).
+''' Page 13 (特別処理) jobs pressed on their own menu buttons: the account-system change (62): its list and its 開始.
 ''' </summary>
 <Collection("Database")>
 Public Class J13SpJobTests
@@ -37,6 +37,42 @@ Public Class J13SpJobTests
         Assert.Equal("1 一般法人 法人 一般", listed)
         Assert.Equal("一般法人 法人 一般", chosen)
         Assert.Equal("開始", f10)
+    End Sub
+
+    ''' <summary>
+    ''' 13-62 科目体系変更: the family's second system (一般法人（消耗品費）, 17 accounts) chosen by its number in the list and
+    ''' F10 開始 answered Yes: the screen pressed open again shows it as the system in use, with its 17 accounts.
+    ''' </summary>
+    <Fact>
+    Public Sub StartChangesToTheChosenSystemsAccounts()
+        Dim chosen As String = Nothing, inUse As String = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If TypeOf f Is frmZaiFwKamokuTaikeiList Then
+                                        J02SwJobTests.TypeInto(f.Controls.Find("txtNumber", True).Single(), "2")
+                                        DirectCast(f.Controls.Find("btnKakunin", True).Single(), Button).PerformClick()
+                                        Return True
+                                    End If
+                                    Return False
+                                End Function)
+        Try
+            job.Run("mnuSpKamokuTaikeiHenko", Sub(screen)
+                                                  DirectCast(screen.Controls.Find("btnUpdate", True).Single(), Button).PerformClick()
+                                                  Application.DoEvents()
+                                                  Dim target = DirectCast(screen.Controls.Find("dgdHenkoKamokuTaikei", True).Single(), GrapeCity.Win.ElTabelle.MultiRowSheet)
+                                                  chosen = target(0, 0, 0).Text & " " & target(0, 1, 0).Text
+                                                  BMenuJob.Press(screen, 10)
+                                                  Dim again As Form = job.Open("mnuSpKamokuTaikeiHenko")
+                                                  Dim now = DirectCast(again.Controls.Find("dgdGenzaiShiyoKamokuTaikei", True).Single(), GrapeCity.Win.ElTabelle.MultiRowSheet)
+                                                  inUse = now(0, 0, 0).Text & " " & now(0, 1, 0).Text
+                                              End Sub)
+        Finally
+            Db.Exec("DELETE FROM M_ZaiKanjoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 30")
+            Db.Exec("UPDATE M_ZaiBasicInfo SET KamokuTaikeiNaibuID = 1, KamokuTaikeiSubID = 0, KamokuTaikeiName = N'一般法人' WHERE JimushoID = '0001' AND NaibuID = 1")
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("一般法人（消耗品費） 17", chosen)
+        Assert.Contains(job.Messages, Function(m) m.Contains("処理が終了しました。"))
+        Assert.Equal("一般法人（消耗品費） 17", inUse)
     End Sub
 
 End Class
