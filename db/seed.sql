@@ -1525,6 +1525,9 @@ SELECT JimushoID, 2, KamokuNaibuID, ShiyoKbn, KamokuCode, KamokuCodeChar, Kamoku
 INSERT INTO M_CmmKomonsakiShoriKbn (NaibuID, JimushoID, SubSystemID, SubSystemUseFlg, FromJigyoNendo, ToJigyoNendo, DataVersion, ShorijokyoKbn, ConvertKbn, LastUpdateUserID, LastUpdateTime)
 SELECT NaibuID, JimushoID, N'Zai', 1, FromJigyoNendo, ToJigyoNendo, 0, 0, 0, N'zai01', N'2026-04-01'
   FROM M_CmmKomonsakiInfo WHERE JimushoID = N'0001';
+-- The branch's one association summary (連想摘要) of 売上高, without tax settings of its own, which 13-38 別顧問先からの摘要情報引用
+-- (mnuSpTekiyoInyoInfo) quotes into the first client's summaries.
+INSERT INTO M_ZaiTekiyoRenso (JimushoID, NaibuID, KamokuNaibuID, RensoTekiyoNumber, UseCount, Tekiyo, Furigana, KazeiKbn, ZeiRituKbn, InputKbn, SeikyuKbn, LastUpdateUserID, LastUpdateTime, TokureiName) VALUES (N'0001', 2, 5, 1, 0, N'大阪支店売上', N'', NULL, NULL, NULL, NULL, N'zai01', N'2026-04-01', N'');
 
 -- 13-62 科目体系変更 (ZaiSpKamokuTaikeiHenkoResultDac) lists the account systems of the client's system family (KamokuTaikeiID)
 -- and its 開始 replaces the client's accounts (and, with 詳細出力設定情報, its total lines and report lines) by the chosen

@@ -1,7 +1,8 @@
 Imports Jalnorex.Ixvorio.Zai.Fw.UI
 
 ''' <summary>
-''' Page 13 (特別処理) jobs pressed on their own menu buttons: the account-system change (62): its list and its 開始.
+''' Page 13 (特別処理) jobs pressed on their own menu buttons: the quote of another client's summaries (38) and the
+''' account-system change (62): its list and its 開始.
 ''' </summary>
 <Collection("Database")>
 Public Class J13SpJobTests
@@ -73,6 +74,43 @@ Public Class J13SpJobTests
         Assert.Equal("一般法人（消耗品費） 17", chosen)
         Assert.Contains(job.Messages, Function(m) m.Contains("処理が終了しました。"))
         Assert.Equal("一般法人（消耗品費） 17", inUse)
+    End Sub
+
+    ''' <summary>
+    ''' 13-38 別顧問先からの摘要情報引用: the branch's number 1002 typed shows its name; with only 連想摘要情報 left checked, F10
+    ''' 開始 answered Yes quotes the branch's association summary of 売上高, which 01-34 摘要登録 shows for 511.
+    ''' </summary>
+    <Fact>
+    Public Sub QuoteFromTheBranchBringsItsSummary()
+        Dim name As String = Nothing, shown As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            job.Run("mnuSpTekiyoInyoInfo", Sub(screen)
+                                               J02SwJobTests.TypeInto(screen.Controls.Find("txtKomonsakiNumber", True).Single(), "1002")
+                                               For Each box As String In {"chkTekiyo1", "chkTekiyo2", "chkTekiyo3", "chkHojo"}
+                                                   Dim check = DirectCast(screen.Controls.Find(box, True).Single(), CheckBox)
+                                                   check.Focus()
+                                                   check.Checked = False
+                                               Next
+                                               Application.DoEvents()
+                                               name = screen.Controls.Find("txtKomonsakiName", True).Single().Text
+                                               BMenuJob.Press(screen, 10)
+                                               Dim tekiyo As Form = job.Open("mnuMsTekiyoInput")
+                                               Dim code As Control = tekiyo.Controls.Find("uclKamokuCode", True).First()
+                                               code.Text = "511"
+                                               PMsPage01JobTests.Validated(code)
+                                               shown = DirectCast(tekiyo.Controls.Find("dgdRensoTekiyo", True).Single(), GrapeCity.Win.ElTabelle.MultiRowSheet)(0, 0, 0).Text
+                                           End Sub)
+        Finally
+            Db.Exec("DELETE FROM M_ZaiTekiyoRenso WHERE JimushoID = '0001' AND NaibuID = 1")
+            ' 01-34 refuses to close over the quoted line ("請求区分を選択してください。", its own check of the line's billing kind),
+            ' so its client lock stays behind.
+            Db.Exec("DELETE FROM T_FwkExclusion WHERE JimushoID = '0001' AND NaibuID = 1 AND DetailesFuncID = 'ZaiF'")
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Contains("大阪支店", name)
+        Assert.Contains(job.Messages, Function(m) m.Contains("処理が終了しました。"))
+        Assert.Equal("大阪支店売上", shown)
     End Sub
 
 End Class
