@@ -607,6 +607,8 @@ INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemNa
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 59, N'5', N'社宅・住宅', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 59, N'6', N'共通賄建家', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 59, N'7', N'共通賄建家雇人', N'zai01', N'2026-04-01');
+-- the client's basic account system (基本科目体系, 003 frmZaiMsBasicShiwakeInputMonth.vb:101: KbnNameID 65+KamokuTaikeiID, item KamokuTaikeiSubID)
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 66, N'0', N'一般法人', N'zai01', N'2026-04-01');
 
 -- the tax-category setting of the account pair every journal check looks up (031 ZaiFw2ShohizeiKbnLogic
 -- IsShiwakeKazeiKbnErrorDBLess2 refuses a voucher whose pair has no row, and GetShiwakeShohizeiKbnDefault takes its

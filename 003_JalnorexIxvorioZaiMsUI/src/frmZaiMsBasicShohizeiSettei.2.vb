@@ -711,7 +711,7 @@ Partial Public Class frmZaiMsBasicShohizeiSettei
                     Return True
                 End If
                 '入力チェック4
-                If Not ShohizeiCalcMethodKbnCheck() Then
+                If ShohizeiCalcMethodKbnCheck() Then
                     Return True
                 End If
             End If

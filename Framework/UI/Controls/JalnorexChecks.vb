@@ -54,6 +54,14 @@ Namespace Jalnorex.Ixvorio.Framework.UI
     ''' </summary>
     Public Class JalnorexRadioButton
         Inherits System.Windows.Forms.RadioButton
+
+        Public Sub New()
+            MyBase.New()
+            ' Mono's button draws its caption as a text box's (TextBoxControl: whole lines only, as its Label, see JalnorexLabel):
+            ' a caption taller than the button, or wrapped past its height, showed nothing at all. It draws it as Windows does.
+            Dim flags As Reflection.FieldInfo = GetType(System.Windows.Forms.ButtonBase).GetField("text_format_flags", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            If flags IsNot Nothing Then flags.SetValue(Me, CType(flags.GetValue(Me), TextFormatFlags) And Not TextFormatFlags.TextBoxControl)
+        End Sub
     End Class
 
 End Namespace

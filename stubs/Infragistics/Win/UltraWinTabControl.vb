@@ -303,6 +303,7 @@ Namespace Infragistics.Win.UltraWinTabControl
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            PlaceSharedControls() ' the Designer adds the shared controls to their page after the tabs
         End Sub
 
         Friend Sub OnTabsAdded()

@@ -12,6 +12,39 @@ Imports Jalnorex.Ixvorio.Framework.UI
 Public Class PMsPage01JobTests
 
     ''' <summary>
+    ''' 01-31: the first page names the basic account system; 次へ shows the tax page with its choices, the check-level
+    ''' captions drawn; 次へ again leaves it for the processing page.
+    ''' </summary>
+    <Fact>
+    Public Sub BasicInfoTaxPageShowsItsChoicesAndIsLeft()
+        Dim system As String = Nothing, taxPage As String = Nothing, drawn As String = Nothing, nextPage As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuMsBasicInfoInput", Sub(screen)
+                                           Dim tree = DirectCast(screen, TreeInputBase2)
+                                           system = screen.Controls.Find("lblKamokuTaikei", True).Single().Text
+                                           DirectCast(screen.Controls.Find("btnBaseMoveNext", True).Single(), Button).PerformClick()
+                                           Application.DoEvents()
+                                           taxPage = tree.CurrentPage.Name & If(tree.CurrentPage.Controls.Find("flpShohizeiSettei", True).Single().Visible, " shown", " empty")
+                                           ' Each caption's part of the button (right of its circle) holds the drawn words' pixels.
+                                           drawn = String.Join(",", {"0", "1", "2"}.Select(Function(n)
+                                                                                           Dim b As Control = tree.CurrentPage.Controls.Find("optShiwakeKazeiCheckLevelKbn" & n, True).Single()
+                                                                                           Using bmp As New System.Drawing.Bitmap(b.Width, b.Height)
+                                                                                               b.DrawToBitmap(bmp, New System.Drawing.Rectangle(0, 0, b.Width, b.Height))
+                                                                                               Return CStr(Enumerable.Range(20, b.Width - 20).Any(Function(x) Enumerable.Range(0, b.Height).Any(Function(y) Math.Abs(CInt(bmp.GetPixel(x, y).R) - b.BackColor.R) + Math.Abs(CInt(bmp.GetPixel(x, y).G) - b.BackColor.G) + Math.Abs(CInt(bmp.GetPixel(x, y).B) - b.BackColor.B) > 150)))
+                                                                                           End Using
+                                                                                       End Function))
+                                           DirectCast(screen.Controls.Find("btnBaseMoveNext", True).Single(), Button).PerformClick()
+                                           Application.DoEvents()
+                                           nextPage = tree.CurrentPage.Name
+                                       End Sub)
+        Assert.Empty(job.Errors)
+        Assert.Equal("一般法人", system)
+        Assert.Equal("frmZaiMsBasicShohizeiSettei shown", taxPage)
+        Assert.Equal("True,True,True", drawn)
+        Assert.Equal("frmZaiMsBasicShoriSettei", nextPage)
+    End Sub
+
+    ''' <summary>
     ''' 01-32: the account list shows its columns; the code typed into the head-search box moves to its row; a name typed
     ''' over it is saved by 確認 and shown again when the screen is reopened from the menu; F9's print screen prints the
     ''' account list (PDF) with the new name.
