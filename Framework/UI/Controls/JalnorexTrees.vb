@@ -299,7 +299,6 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                 page.Visible = False
                 page.Dock = DockStyle.Fill
                 m_Pages(kv.Key) = page
-                pnlBaseApp.Controls.Add(page)
             Next
         End Sub
 
@@ -393,6 +392,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             If node Is Nothing OrElse Not m_Pages.TryGetValue(node.Name, page) Then Return
             If m_CurrentPage IsNot Nothing AndAlso m_CurrentPage IsNot page Then m_CurrentPage.Visible = False
             m_CurrentPage = page
+            ' A page joins the page area when first shown: the screens take the pages there for loaded ones.
+            If page.Parent Is Nothing Then pnlBaseApp.Controls.Add(page)
             page.Visible = True
             page.BringToFront()
             page.DoAfterSelect()
