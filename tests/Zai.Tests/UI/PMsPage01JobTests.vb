@@ -93,11 +93,15 @@ Public Class PMsPage01JobTests
         Assert.Contains("普通預金Ａ", text)
     End Sub
 
-    ''' <summary>01-34: a summary typed for an account on the association page, then 次へ: the next page opens and the summary is stored.</summary>
+    ''' <summary>
+    ''' 01-34: a summary typed for an account on the association page, then 次へ: the next page opens and the summary is
+    ''' stored; reopened from the menu, the account shows it and the screen closes without a word (its empty tax kind read
+    ''' as no tax kind).
+    ''' </summary>
     <Fact>
     Public Sub TypedSummaryIsSavedOnNext()
-        Dim stored As Object = Nothing
-        Dim job As New BMenuJob(Function(f) False)
+        Dim stored As Object = Nothing, shownAgain As String = Nothing, closed As Boolean
+        Dim job As New BMenuJob(Function(f) False), again As BMenuJob = Nothing
         Try
             job.Run("mnuMsTekiyoInput", Sub(screen)
                                             Dim code As Control = screen.Controls.Find("uclKamokuCode", True).First()
@@ -112,11 +116,25 @@ Public Class PMsPage01JobTests
                                             Application.DoEvents()
                                         End Sub)
             stored = Scalar("SELECT Tekiyo FROM M_ZaiTekiyoRenso WHERE JimushoID = '0001' AND NaibuID = 1 AND Tekiyo = 'URIAGE1'")
+            again = New BMenuJob(Function(f) False)
+            again.Run("mnuMsTekiyoInput", Sub(screen)
+                                              Dim code As Control = screen.Controls.Find("uclKamokuCode", True).First()
+                                              code.Text = "511"
+                                              Validated(code)
+                                              shownAgain = DirectCast(screen.Controls.Find("dgdRensoTekiyo", True).Single(), MultiRowSheet)(0, 0, 0).Text
+                                              screen.Close()
+                                              Application.DoEvents()
+                                              closed = screen.IsDisposed
+                                          End Sub)
         Finally
             Exec("DELETE FROM M_ZaiTekiyoRenso WHERE JimushoID = '0001' AND NaibuID = 1 AND Tekiyo = 'URIAGE1'")
         End Try
         Assert.Empty(job.Errors)
         Assert.Equal("URIAGE1", stored)
+        Assert.Empty(again.Errors)
+        Assert.Equal("URIAGE1", shownAgain)
+        Assert.Empty(again.Messages)
+        Assert.True(closed)
     End Sub
 
     ''' <summary>01-38: the budget lists the P/L accounts; a month's amount typed for 売上高 is stored when the screen closes.</summary>
