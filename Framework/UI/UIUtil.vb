@@ -302,7 +302,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
         ''' <summary>選択入力欄で選ばれている値(SetValue の逆)</summary>
         Public Shared Function GetValue(ByVal combo As JalnorexComboEditor) As Object
-            Return combo.Value
+            Dim item As GrapeCity.Win.Input.ComboItem = TryCast(combo.SelectedItem, GrapeCity.Win.Input.ComboItem)
+            Return If(item IsNot Nothing, item.Value, combo.Value)
         End Function
 
         Private Shared Function ToResult2(ByVal r As DialogResult) As MessageDialogResult2

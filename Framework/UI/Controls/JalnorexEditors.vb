@@ -483,19 +483,17 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Public Property TextVAlign As AlignVertical
         Public Property BorderStyle As BorderStyle
 
-        ''' <summary>選択項目の値(ComboItem の Value、なければ文字)</summary>
+        ''' <summary>表示されている文字(選択項目の表示文字。Designer も画面も表示文字で読み書きします)。値または表示文字の同じ項目を選ばせます</summary>
         <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
         Public Overrides Property Value As Object
             Get
-                Dim item As ComboItem = TryCast(Me.SelectedItem, ComboItem)
-                If item IsNot Nothing Then Return item.Value
                 Return Me.Text
             End Get
             Set(value As Object)
                 Dim s As String = If(value Is Nothing OrElse IsDBNull(value), "", value.ToString())
                 For i As Integer = 0 To Me.Items.Count - 1
                     Dim item As ComboItem = TryCast(Me.Items(i), ComboItem)
-                    If item IsNot Nothing AndAlso item.Value IsNot Nothing AndAlso item.Value.ToString() = s Then
+                    If item IsNot Nothing AndAlso ((item.Value IsNot Nothing AndAlso item.Value.ToString() = s) OrElse (s <> "" AndAlso item.Content = s)) Then
                         Me.SelectedIndex = i
                         Return
                     End If

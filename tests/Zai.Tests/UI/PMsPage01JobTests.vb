@@ -204,6 +204,45 @@ Public Class PMsPage01JobTests
         Assert.Equal("2", CStr(stored))
     End Sub
 
+    ''' <summary>
+    ''' 01-61: the chosen page (01) shows its job buttons; 32 勘定科目 chosen and 追加 into the first slot, 確認 stores it
+    ''' under that slot, and the menu's page 00 then shows the job's button.
+    ''' </summary>
+    <Fact>
+    Public Sub UserMenuPageShowsItsJobsAndTheAddedOneIsOnPage00()
+        Dim shown As String = Nothing, onPage00 As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            job.Run("mnuFwUserMenuSettei", Sub(screen)
+                                               Dim page As Control = screen.Controls.Find("pnlPage", True).Single()
+                                               Dim shownButtons = Buttons(page).Where(Function(b) b.Visible AndAlso b.Text <> "").ToList()
+                                               shown = String.Join(",", shownButtons.Select(Function(b) b.Text).OrderBy(Function(t) t).Take(2))
+                                               Dim list = DirectCast(screen.Controls.Find("shtUserSetteiMenu", True).Single(), Sheet)
+                                               list.ActivePosition = New Position(1, 0)
+                                               shownButtons.First(Function(b) b.MenuID = "mnuMsKanjoKamokuInput").Focus()
+                                               DirectCast(screen.Controls.Find("btnAdd", True).Single(), Button).PerformClick()
+                                               DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                               Application.DoEvents()
+                                           End Sub)
+            Dim again As New BMenuJob(Function(f) False)
+            again.Run("mnuFwUserMenuSettei", Sub(screen)
+                                                 Dim menu As Form = Application.OpenForms.OfType(Of Jalnorex.Ixvorio.Zai.Fw.UI.frmZaiFwMenu)().First()
+                                                 DirectCast(menu.Controls.Find("btnMenu0", True).Single(), Button).PerformClick()
+                                                 Application.DoEvents()
+                                                 onPage00 = String.Join(",", Buttons(menu.Controls.Find("pnlPage", True).Single()).Where(Function(b) b.Visible AndAlso b.Text <> "").Select(Function(b) b.Text))
+                                             End Sub)
+        Finally
+            Exec("DELETE FROM M_ZaiUserSetteiMenu WHERE JimushoID = '0001'")
+        End Try
+        Assert.Empty(job.Errors)
+        Assert.Equal("31 基本情報登録・訂正,32 勘定科目情報登録・訂正", shown)
+        Assert.Equal("31 勘定科目情報登録・訂正", onPage00)
+    End Sub
+
+    Private Shared Function Buttons(ByVal parent As Control) As IEnumerable(Of Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwMenuButton)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) If(TypeOf c Is Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwMenuButton, {DirectCast(c, Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwMenuButton)}, Buttons(c)))
+    End Function
+
     ''' <summary>Types text into a grid's cell as its user does: the grid's view moves to the cell and takes the text (committed as a typed value).</summary>
     Friend Shared Sub TypeInto(ByVal grid As GridBase, ByVal row As Integer, ByVal column As Integer, ByVal text As String)
         Dim view = DirectCast(GetType(GridBase).GetProperty("View", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(grid), DataGridView)
