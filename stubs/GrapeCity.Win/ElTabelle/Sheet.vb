@@ -682,6 +682,11 @@ Namespace GrapeCity.Win.ElTabelle
             Return SheetArea.None
         End Function
 
+        ''' <summary>The current cell, made one that can't be entered, is left for the next one of its row (or after) that can</summary>
+        Friend Sub LeaveIfCurrent(ByVal row As Integer, ByVal column As Integer)
+            If CurrentRow = row AndAlso CurrentColumn = column AndAlso row < View.RowCount AndAlso column < View.ColumnCount AndAlso Not CanEnter(row, column) Then MoveBy(0, 1, True)
+        End Sub
+
         ''' <summary>Moves the current cell by a key action</summary>
         Protected Sub MoveBy(ByVal rows As Integer, ByVal columns As Integer, ByVal wrap As Boolean)
             Dim r As Integer = CurrentRow + rows

@@ -217,8 +217,6 @@ Public Class PMsPage01JobTests
                                                Dim page As Control = screen.Controls.Find("pnlPage", True).Single()
                                                Dim shownButtons = Buttons(page).Where(Function(b) b.Visible AndAlso b.Text <> "").ToList()
                                                shown = String.Join(",", shownButtons.Select(Function(b) b.Text).OrderBy(Function(t) t).Take(2))
-                                               Dim list = DirectCast(screen.Controls.Find("shtUserSetteiMenu", True).Single(), Sheet)
-                                               list.ActivePosition = New Position(1, 0)
                                                shownButtons.First(Function(b) b.MenuID = "mnuMsKanjoKamokuInput").Focus()
                                                DirectCast(screen.Controls.Find("btnAdd", True).Single(), Button).PerformClick()
                                                DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
