@@ -62,7 +62,8 @@ Namespace Infragistics.Win.UltraWinTabControl
         Excel
         VisualStudio
         StateButtons
-        Wizard
+        ' 8: the style 003 frmZaiMsBasicShohizeiSettei sets by number where only one tab's settings are shown (no tab row)
+        Wizard = 8
         NotePage
         NotePageFlat
     End Enum
@@ -270,7 +271,19 @@ Namespace Infragistics.Win.UltraWinTabControl
         Public Property UseFlatMode As Infragistics.Win.DefaultableBoolean
         Public Property UseOsThemes As Infragistics.Win.DefaultableBoolean
         Public Property ViewStyle As ViewStyle
+
+        ''' <summary>The look; the wizard style shows no row of tab buttons (the program picks the page)</summary>
         Public Property Style As UltraTabControlStyle
+            Get
+                Return m_Style
+            End Get
+            Set(value As UltraTabControlStyle)
+                m_Style = value
+                m_Header.Visible = (value <> UltraTabControlStyle.Wizard)
+                PerformLayout()
+            End Set
+        End Property
+        Private m_Style As UltraTabControlStyle
 
         ''' <summary>Size of a tab button (empty: sized to its text)</summary>
         Public Property TabSize As Size
@@ -348,7 +361,8 @@ Namespace Infragistics.Win.UltraWinTabControl
 
         Private Function PageArea() As Rectangle
             Dim r As Rectangle = Me.ClientRectangle
-            Return New Rectangle(r.Left, r.Top + m_Header.Height, r.Width, Math.Max(0, r.Height - m_Header.Height))
+            Dim header As Integer = If(m_Style = UltraTabControlStyle.Wizard, 0, m_Header.Height)
+            Return New Rectangle(r.Left, r.Top + header, r.Width, Math.Max(0, r.Height - header))
         End Function
 
         ''' <summary>Brings the shared controls onto the selected page once the control shows (a designer may have put

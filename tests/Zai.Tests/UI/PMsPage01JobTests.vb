@@ -13,11 +13,12 @@ Public Class PMsPage01JobTests
 
     ''' <summary>
     ''' 01-31: the first page names the basic account system; 次へ shows the tax page with its choices, the check-level
-    ''' captions drawn; 次へ again leaves it for the processing page.
+    ''' captions drawn, and no 適格請求書発行事業者前 tab (the client has no early-application row); 次へ again leaves it
+    ''' for the processing page.
     ''' </summary>
     <Fact>
     Public Sub BasicInfoTaxPageShowsItsChoicesAndIsLeft()
-        Dim system As String = Nothing, taxPage As String = Nothing, drawn As String = Nothing, nextPage As String = Nothing
+        Dim system As String = Nothing, taxPage As String = Nothing, drawn As String = Nothing, nextPage As String = Nothing, beforeTab As Boolean = True
         Dim job As New BMenuJob(Function(f) False)
         job.Run("mnuMsBasicInfoInput", Sub(screen)
                                            Dim tree = DirectCast(screen, TreeInputBase2)
@@ -33,14 +34,19 @@ Public Class PMsPage01JobTests
                                                                                                Return CStr(Enumerable.Range(20, b.Width - 20).Any(Function(x) Enumerable.Range(0, b.Height).Any(Function(y) Math.Abs(CInt(bmp.GetPixel(x, y).R) - b.BackColor.R) + Math.Abs(CInt(bmp.GetPixel(x, y).G) - b.BackColor.G) + Math.Abs(CInt(bmp.GetPixel(x, y).B) - b.BackColor.B) > 150)))
                                                                                            End Using
                                                                                        End Function))
+                                           ' A client with no early-application row (its year after the invoice start) has only the settings after it: no 適格請求書発行事業者前 tab to click.
+                                           Dim before As Button = ButtonCaptioned(tree.CurrentPage.Controls.Find("tabInvoceSetting", True).Single(), "適格請求書発行事業者前")
+                                           beforeTab = before IsNot Nothing AndAlso before.Visible
                                            DirectCast(screen.Controls.Find("btnBaseMoveNext", True).Single(), Button).PerformClick()
                                            Application.DoEvents()
                                            nextPage = tree.CurrentPage.Name
                                        End Sub)
-        Assert.Empty(job.Errors)
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
         Assert.Equal("一般法人", system)
         Assert.Equal("frmZaiMsBasicShohizeiSettei shown", taxPage)
         Assert.Equal("True,True,True", drawn)
+        Assert.False(beforeTab, "the 適格請求書発行事業者前 tab is offered")
+        Assert.DoesNotContain(job.Messages, Function(m) m.Contains("エラー"))
         Assert.Equal("frmZaiMsBasicShoriSettei", nextPage)
     End Sub
 
@@ -239,6 +245,16 @@ Public Class PMsPage01JobTests
 
     Private Shared Function Buttons(ByVal parent As Control) As IEnumerable(Of Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwMenuButton)
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) If(TypeOf c Is Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwMenuButton, {DirectCast(c, Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwMenuButton)}, Buttons(c)))
+    End Function
+
+    ''' <summary>The button under the control that shows the caption (a tab's button)</summary>
+    Private Shared Function ButtonCaptioned(ByVal parent As Control, ByVal caption As String) As Button
+        For Each c As Control In parent.Controls
+            If TypeOf c Is Button AndAlso c.Text = caption Then Return DirectCast(c, Button)
+            Dim inner As Button = ButtonCaptioned(c, caption)
+            If inner IsNot Nothing Then Return inner
+        Next
+        Return Nothing
     End Function
 
     ''' <summary>Types text into a grid's cell as its user does: the grid's view moves to the cell and takes the text (committed as a typed value).</summary>
