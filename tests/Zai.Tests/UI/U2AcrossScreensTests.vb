@@ -94,18 +94,19 @@ Public Class U2AcrossScreensTests
 
     ''' <summary>
     ''' The report list of print screens names their reports in words, one copy each: 04-53 annual daily totals (the list's
-    ''' own default), 03-32 consumption-tax breakdown (the copies its Load sets) and 02-35 check list.
+    ''' own default), 03-32 consumption-tax breakdown (the copies its Load sets), 02-35 check list and 02-52 / 02-53 ledgers
+    ''' (named by their paper).
     ''' </summary>
     <Fact>
     Public Sub PrintScreensListTheirReportsInWords()
         Dim listed As New List(Of String)()
-        For Each menuID As String In {"mnuHjNenkanShukeiOutput", "mnuShKeisanOutput", "mnuSwCheckListOutput"}
+        For Each menuID As String In {"mnuHjNenkanShukeiOutput", "mnuShKeisanOutput", "mnuSwCheckListOutput", "mnuGtMotochoOutput", "mnuGtHojoMotochoOutput"}
             Call New BMenuJob(Function(f) False).Run(menuID, Sub(screen)
                                                                  Dim list = DirectCast(screen.Controls.Find("shtReportList", True).Single(), GrapeCity.Win.ElTabelle.Sheet)
                                                                  listed.Add(list(2, 0).Text & "/" & list(8, 0).Text)
                                                              End Sub)
         Next
-        Assert.Equal({"年間日別集計表/1", "消費税計算内訳表(課税標準額)/1", "仕訳チェックリスト/1"}, listed.ToArray())
+        Assert.Equal({"年間日別集計表/1", "消費税計算内訳表(課税標準額)/1", "仕訳チェックリスト/1", "Ａ４白紙総勘定元帳/1", "Ａ４白紙補助元帳/1"}, listed.ToArray())
     End Sub
 
     ''' <summary>
@@ -143,8 +144,8 @@ Public Class U2AcrossScreensTests
 
     ''' <summary>
     ''' Grids head their columns in words: 13-31 branch merge (its list of clients to merge and the client-select dialog of
-    ''' 顧問先追加), 13-41 recovery, 13-51 extraction titles, 13-52 extraction and the voucher list of 02-31 journal entry,
-    ''' each opened from its menu button.
+    ''' 顧問先追加), 13-41 recovery, 13-51 extraction titles, 13-52 extraction, the voucher list of 02-31 journal entry and
+    ''' the items to verify of 02-34 voucher verification, each opened from its menu button.
     ''' </summary>
     <Fact>
     Public Sub GridsHeadTheirColumnsInWords()
@@ -165,7 +166,8 @@ Public Class U2AcrossScreensTests
         For Each job In {Tuple.Create("mnuSpIjyoRestoreShori", {"dgdIjyoRestore"}),
                          Tuple.Create("mnuSpKaikeiDataHyodaiInput", {"dgdKaikeiDataHyodai"}),
                          Tuple.Create("mnuSpKaikeiDataChushutsu", {"dgdHyodai", "dgdHyodaiResult"}),
-                         Tuple.Create("mnuSwShiwakeInput", {"dgdShiwakeDenpyo"})}
+                         Tuple.Create("mnuSwShiwakeInput", {"dgdShiwakeDenpyo"}),
+                         Tuple.Create("mnuSwVerify", {"shtVerifySettei"})}
             Dim opened As New BMenuJob(Function(f) False)
             opened.Run(job.Item1, Sub(screen)
                                       For Each grid As String In job.Item2
