@@ -59,6 +59,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
         Public Sub New()
             MyBase.New()
+            ' ページの設計時の大きさ(ページの確認ボタン・固定ガイドはこの大きさに置かれています)
+            Me.Size = New Size(850, 595)
             btnAffirmation = New JalnorexButton()
             btnAffirmation.Name = "btnAffirmation"
             btnAffirmation.Text = "確認"
@@ -210,12 +212,19 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Private ReadOnly m_PageNames As New Dictionary(Of String, String)()
         Private ReadOnly m_Pages As New Dictionary(Of String, TreePageBase2)()
         Private m_CurrentPage As TreePageBase2
+        ''' <summary>画面がフォントに合わせて拡大した倍率(その後に生成するページも同じに拡大します)</summary>
+        Private m_Scale As New SizeF(1.0F, 1.0F)
+
+        Protected Overrides Sub ScaleCore(ByVal dx As Single, ByVal dy As Single)
+            m_Scale = New SizeF(m_Scale.Width * dx, m_Scale.Height * dy)
+            MyBase.ScaleCore(dx, dy)
+        End Sub
 
         Public Sub New()
             MyBase.New()
             uclBaseHeader = New JalnorexHeaderControl() With {.Name = "uclBaseHeader", .Dock = DockStyle.Top}
             uclBaseFunction = New JalnorexFunctionControl() With {.Name = "uclBaseFunction", .Dock = DockStyle.Bottom}
-            pnlBaseTree = New JalnorexPanel() With {.Name = "pnlBaseTree", .Dock = DockStyle.Left, .Width = 240}
+            pnlBaseTree = New JalnorexPanel() With {.Name = "pnlBaseTree", .Dock = DockStyle.Left, .Width = 166}  ' 1016 幅の画面のうち、ページ(幅 850)の残り
             pnlBaseFixedArea = New JalnorexPanel() With {.Name = "pnlBaseFixedArea", .Dock = DockStyle.Fill}
             pnlBaseApp = New JalnorexPanel() With {.Name = "pnlBaseApp", .Dock = DockStyle.Fill}
             pnlBaseFixedArea.Controls.Add(pnlBaseApp)
@@ -297,7 +306,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                 Dim page As TreePageBase2 = DirectCast(Activator.CreateInstance(t), TreePageBase2)
                 page.Name = kv.Value
                 page.Visible = False
-                page.Dock = DockStyle.Fill
+                ' ページは設計時の大きさ(画面と同じ倍率)のまま置きます: 固定ガイドなど位置の決まったコントロールに、広げた一覧が重ならないように
+                page.Scale(m_Scale)
                 m_Pages(kv.Key) = page
                 pnlBaseApp.Controls.Add(page)
             Next

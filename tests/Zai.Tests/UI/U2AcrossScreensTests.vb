@@ -93,6 +93,22 @@ Public Class U2AcrossScreensTests
     End Sub
 
     ''' <summary>
+    ''' A screen of pages (01-34 摘要, opened from its menu button) shows its page whole: the page's 確認 lies inside the
+    ''' screen, and its list is under no other control of the page (the fixed guide at the page's foot).
+    ''' </summary>
+    <Fact>
+    Public Sub APageShowsItsListAndItsConfirmButton()
+        Dim seen As New List(Of String)()
+        Call New BMenuJob(Function(f) False).Run("mnuMsTekiyoInput", Sub(screen)
+                                                                         Dim area As Drawing.Rectangle = screen.RectangleToScreen(screen.ClientRectangle)
+                                                                         Dim ok As Control = screen.Controls.Find("btnAffirmation", True).First(Function(b) b.Visible)
+                                                                         If Not area.Contains(ok.RectangleToScreen(ok.ClientRectangle)) Then seen.Add("確認 outside the screen")
+                                                                         seen.AddRange(Covered(screen, {"dgdRensoTekiyo"}))
+                                                                     End Sub)
+        Assert.True(seen.Count = 0, String.Join(", ", seen))
+    End Sub
+
+    ''' <summary>
     ''' The report list of print screens names their reports in words, one copy each: 04-53 annual daily totals (the list's
     ''' own default), 03-32 consumption-tax breakdown (the copies its Load sets), 02-35 check list and 02-52 / 02-53 ledgers
     ''' (named by their paper).
