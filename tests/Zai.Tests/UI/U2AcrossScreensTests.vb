@@ -161,7 +161,8 @@ Public Class U2AcrossScreensTests
     ''' <summary>
     ''' Grids head their columns in words: 13-31 branch merge (its list of clients to merge and the client-select dialog of
     ''' 顧問先追加), 13-41 recovery, 13-51 extraction titles, 13-52 extraction, the voucher list of 02-31 journal entry and
-    ''' the items to verify of 02-34 voucher verification, each opened from its menu button.
+    ''' the items to verify of 02-34 voucher verification, each opened from its menu button, and the code-summary page of
+    ''' 01-34 summaries.
     ''' </summary>
     <Fact>
     Public Sub GridsHeadTheirColumnsInWords()
@@ -192,7 +193,50 @@ Public Class U2AcrossScreensTests
                                   End Sub)
             missing.AddRange(opened.Errors.Where(Function(x) x.StartsWith(job.Item1)))
         Next
+        Dim tekiyo As New BMenuJob(Function(f) False)
+        tekiyo.Run("mnuMsTekiyoInput", Sub(screen)
+                                           Dim tree = DirectCast(screen.Controls.Find("treBase", True).Single(), TreeView)
+                                           tree.SelectedNode = tree.Nodes(0).Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = "コード摘要登録・訂正")
+                                           Application.DoEvents()
+                                           missing.AddRange(Unheaded(screen, "dgdCodeTekiyo"))
+                                       End Sub)
         Assert.True(dialogSeen, String.Join(" | ", merge.Errors.Concat(merge.Messages)))
+        Assert.True(missing.Count = 0, String.Join(Environment.NewLine, missing))
+    End Sub
+
+    ''' <summary>
+    ''' 01-39 additional information, the account breakdown chosen: 帳表別設定 (the creation it asks for answered Yes) opens
+    ''' the statements' settings, whose list heads its columns in words. The creation and the choice are undone after.
+    ''' </summary>
+    <Fact>
+    Public Sub TheStatementSettingsHeadTheirColumns()
+        Dim missing As New List(Of String)()
+        Dim seen As Boolean
+        Dim context As Jalnorex.Ixvorio.Framework.Data.UserContextData = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiMsChohyoSetteiKus" Then Return False
+                                    seen = True
+                                    missing.AddRange(Unheaded(f, "shtUchiwakeshoName"))
+                                    f.Close()
+                                    Return True
+                                End Function)
+        Try
+            job.Run("mnuMsFukaJohoSettei", Sub(screen)
+                                               context = DirectCast(screen, FormBase).UserContext
+                                               DirectCast(screen.Controls.Find("optKamokuUchiwakeInfoKbn1", True).Single(), RadioButton).Checked = True
+                                               DirectCast(screen.Controls.Find("btnKamokuChohyobetsuSettei", True).Single(), Button).PerformClick()
+                                               Application.DoEvents()
+                                           End Sub)
+        Finally
+            If context IsNot Nothing Then
+                Dim data = New Jalnorex.Ixvorio.Zai.Ms.UI.ServiceGateway.ZaiMsFukaJohoSetteiBusinessLogicGW().GetData(context)
+                data.ZaiBasicInfoData.M_ZaiBasicInfo(0).UchiwakeshoShiyoKbn = False
+                Call New Jalnorex.Ixvorio.Zai.Ms.UI.ServiceGateway.ZaiMsFukaJohoSetteiBusinessLogicGW().SetData(context, data, True, False)
+                Call New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiFukaInfoKamokuSetteiDac().DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID)
+                Call New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiFukaInfoShiyoDac().DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID)
+            End If
+        End Try
+        Assert.True(seen, String.Join(" | ", job.Errors.Concat(job.Messages)))
         Assert.True(missing.Count = 0, String.Join(Environment.NewLine, missing))
     End Sub
 
