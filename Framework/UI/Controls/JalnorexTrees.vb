@@ -307,9 +307,18 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                 page.Name = kv.Value
                 page.Visible = False
                 ' ページは設計時の大きさ(画面と同じ倍率)のまま置きます: 固定ガイドなど位置の決まったコントロールに、広げた一覧が重ならないように
+                ScaleMaximumSize(page)
                 page.Scale(m_Scale)
                 m_Pages(kv.Key) = page
                 pnlBaseApp.Controls.Add(page)
+            Next
+        End Sub
+
+        ''' <summary>ページのコントロールの最大の大きさも画面と同じ倍率にします(拡大でその大きさに切られないように)</summary>
+        Private Sub ScaleMaximumSize(ByVal parent As Control)
+            For Each c As Control In parent.Controls
+                If Not c.MaximumSize.IsEmpty Then c.MaximumSize = New Size(CInt(c.MaximumSize.Width * m_Scale.Width), CInt(c.MaximumSize.Height * m_Scale.Height))
+                ScaleMaximumSize(c)
             Next
         End Sub
 
