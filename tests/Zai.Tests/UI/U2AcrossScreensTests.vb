@@ -93,19 +93,36 @@ Public Class U2AcrossScreensTests
     End Sub
 
     ''' <summary>
+    ''' A screen of pages (01-34 摘要, opened from its menu button) shows its page whole: the page's 確認 lies inside the
+    ''' screen, and its list is under no other control of the page (the fixed guide at the page's foot).
+    ''' </summary>
+    <Fact>
+    Public Sub APageShowsItsListAndItsConfirmButton()
+        Dim seen As New List(Of String)()
+        Call New BMenuJob(Function(f) False).Run("mnuMsTekiyoInput", Sub(screen)
+                                                                         Dim area As Drawing.Rectangle = screen.RectangleToScreen(screen.ClientRectangle)
+                                                                         Dim ok As Control = screen.Controls.Find("btnAffirmation", True).First(Function(b) b.Visible)
+                                                                         If Not area.Contains(ok.RectangleToScreen(ok.ClientRectangle)) Then seen.Add("確認 outside the screen")
+                                                                         seen.AddRange(Covered(screen, {"dgdRensoTekiyo"}))
+                                                                     End Sub)
+        Assert.True(seen.Count = 0, String.Join(", ", seen))
+    End Sub
+
+    ''' <summary>
     ''' The report list of print screens names their reports in words, one copy each: 04-53 annual daily totals (the list's
-    ''' own default), 03-32 consumption-tax breakdown (the copies its Load sets) and 02-35 check list.
+    ''' own default), 03-32 consumption-tax breakdown (the copies its Load sets), 02-35 check list and 02-52 / 02-53 ledgers
+    ''' (named by their paper).
     ''' </summary>
     <Fact>
     Public Sub PrintScreensListTheirReportsInWords()
         Dim listed As New List(Of String)()
-        For Each menuID As String In {"mnuHjNenkanShukeiOutput", "mnuShKeisanOutput", "mnuSwCheckListOutput"}
+        For Each menuID As String In {"mnuHjNenkanShukeiOutput", "mnuShKeisanOutput", "mnuSwCheckListOutput", "mnuGtMotochoOutput", "mnuGtHojoMotochoOutput"}
             Call New BMenuJob(Function(f) False).Run(menuID, Sub(screen)
                                                                  Dim list = DirectCast(screen.Controls.Find("shtReportList", True).Single(), GrapeCity.Win.ElTabelle.Sheet)
                                                                  listed.Add(list(2, 0).Text & "/" & list(8, 0).Text)
                                                              End Sub)
         Next
-        Assert.Equal({"年間日別集計表/1", "消費税計算内訳表(課税標準額)/1", "仕訳チェックリスト/1"}, listed.ToArray())
+        Assert.Equal({"年間日別集計表/1", "消費税計算内訳表(課税標準額)/1", "仕訳チェックリスト/1", "Ａ４白紙総勘定元帳/1", "Ａ４白紙補助元帳/1"}, listed.ToArray())
     End Sub
 
     ''' <summary>
@@ -143,8 +160,9 @@ Public Class U2AcrossScreensTests
 
     ''' <summary>
     ''' Grids head their columns in words: 13-31 branch merge (its list of clients to merge and the client-select dialog of
-    ''' 顧問先追加), 13-41 recovery, 13-51 extraction titles, 13-52 extraction and the voucher list of 02-31 journal entry,
-    ''' each opened from its menu button.
+    ''' 顧問先追加), 13-41 recovery, 13-51 extraction titles, 13-52 extraction, the voucher list of 02-31 journal entry and
+    ''' the items to verify of 02-34 voucher verification, each opened from its menu button, and the code-summary page of
+    ''' 01-34 summaries.
     ''' </summary>
     <Fact>
     Public Sub GridsHeadTheirColumnsInWords()
@@ -165,7 +183,8 @@ Public Class U2AcrossScreensTests
         For Each job In {Tuple.Create("mnuSpIjyoRestoreShori", {"dgdIjyoRestore"}),
                          Tuple.Create("mnuSpKaikeiDataHyodaiInput", {"dgdKaikeiDataHyodai"}),
                          Tuple.Create("mnuSpKaikeiDataChushutsu", {"dgdHyodai", "dgdHyodaiResult"}),
-                         Tuple.Create("mnuSwShiwakeInput", {"dgdShiwakeDenpyo"})}
+                         Tuple.Create("mnuSwShiwakeInput", {"dgdShiwakeDenpyo"}),
+                         Tuple.Create("mnuSwVerify", {"shtVerifySettei"})}
             Dim opened As New BMenuJob(Function(f) False)
             opened.Run(job.Item1, Sub(screen)
                                       For Each grid As String In job.Item2
@@ -174,7 +193,50 @@ Public Class U2AcrossScreensTests
                                   End Sub)
             missing.AddRange(opened.Errors.Where(Function(x) x.StartsWith(job.Item1)))
         Next
+        Dim tekiyo As New BMenuJob(Function(f) False)
+        tekiyo.Run("mnuMsTekiyoInput", Sub(screen)
+                                           Dim tree = DirectCast(screen.Controls.Find("treBase", True).Single(), TreeView)
+                                           tree.SelectedNode = tree.Nodes(0).Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = "コード摘要登録・訂正")
+                                           Application.DoEvents()
+                                           missing.AddRange(Unheaded(screen, "dgdCodeTekiyo"))
+                                       End Sub)
         Assert.True(dialogSeen, String.Join(" | ", merge.Errors.Concat(merge.Messages)))
+        Assert.True(missing.Count = 0, String.Join(Environment.NewLine, missing))
+    End Sub
+
+    ''' <summary>
+    ''' 01-39 additional information, the account breakdown chosen: 帳表別設定 (the creation it asks for answered Yes) opens
+    ''' the statements' settings, whose list heads its columns in words. The creation and the choice are undone after.
+    ''' </summary>
+    <Fact>
+    Public Sub TheStatementSettingsHeadTheirColumns()
+        Dim missing As New List(Of String)()
+        Dim seen As Boolean
+        Dim context As Jalnorex.Ixvorio.Framework.Data.UserContextData = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiMsChohyoSetteiKus" Then Return False
+                                    seen = True
+                                    missing.AddRange(Unheaded(f, "shtUchiwakeshoName"))
+                                    f.Close()
+                                    Return True
+                                End Function)
+        Try
+            job.Run("mnuMsFukaJohoSettei", Sub(screen)
+                                               context = DirectCast(screen, FormBase).UserContext
+                                               DirectCast(screen.Controls.Find("optKamokuUchiwakeInfoKbn1", True).Single(), RadioButton).Checked = True
+                                               DirectCast(screen.Controls.Find("btnKamokuChohyobetsuSettei", True).Single(), Button).PerformClick()
+                                               Application.DoEvents()
+                                           End Sub)
+        Finally
+            If context IsNot Nothing Then
+                Dim data = New Jalnorex.Ixvorio.Zai.Ms.UI.ServiceGateway.ZaiMsFukaJohoSetteiBusinessLogicGW().GetData(context)
+                data.ZaiBasicInfoData.M_ZaiBasicInfo(0).UchiwakeshoShiyoKbn = False
+                Call New Jalnorex.Ixvorio.Zai.Ms.UI.ServiceGateway.ZaiMsFukaJohoSetteiBusinessLogicGW().SetData(context, data, True, False)
+                Call New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiFukaInfoKamokuSetteiDac().DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID)
+                Call New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiFukaInfoShiyoDac().DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID)
+            End If
+        End Try
+        Assert.True(seen, String.Join(" | ", job.Errors.Concat(job.Messages)))
         Assert.True(missing.Count = 0, String.Join(Environment.NewLine, missing))
     End Sub
 
