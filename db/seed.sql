@@ -313,6 +313,9 @@ UPDATE M_ZaiOutputStyle SET BumonNikiHikakuSonnekiZenkiOutput = N'0', BumonNikiH
 -- the management analysis (06-41 frmZaiKbKeieiBunsekiOutput lists only the reports its output style ticks, 058
 -- frmZaiFw2KeieiBunsekiOutputList): its cover (named, with the list of reports) and the business survey, closing entries included
 UPDATE M_ZaiOutputStyle SET KbHyoshiOutputKbn = 1, KbHyoshiName = N'経営分析資料', KbHyoshiIchiranOutput = 1, KbEigyoShirabeOutputKbn = 1, KbEigyoShirabeKessanShiwakeKbn = 1 WHERE JimushoID = N'0001' AND NaibuID = 1;
+-- the closing statements' cover design at the design screen's first choice (058 frmZaiFw2KessanYoshikiDesignSelect, design 0,
+-- which 004 ZaiKsKessanshoHyoshiOutputEditSub prints with no logo picture); NULL made it load the picture 'KsHyoshiP.JPG', in no part
+UPDATE M_ZaiOutputStyle SET KessanshoHyoshiDesignKbn = N'0' WHERE JimushoID = N'0001' AND NaibuID = 1;
 
 -- the client's closing statement (M_ZaiKessansho), as client creation makes it with nothing entered; 006 frmZaiKsInput
 -- writes its output settings into this row at Load;

@@ -7,7 +7,8 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' <summary>
 ''' The closing statements (mnuKsKessanshoInput: 006 frmZaiKsInput on the seeded statement row and equity lines): the
 ''' conditions dialog answered with March and OK, the screen loads its pages; its F9 出力指示 opens the output dialog
-''' (frmZaiKsOutput), whose F9 (no cover: its picture is in no part) prints through 004 ZaiKsKessanshoOutputEdit; F12
+''' (frmZaiKsOutput), whose F9 with its choices as they open (the cover too, in the seeded design 0, which has no picture)
+''' prints through 004 ZaiKsKessanshoOutputEdit; F12
 ''' closes the screen. With J02GtOutputJobTests' April voucher (普通預金 110,000 to 売上高) the balance sheet and the
 ''' income statement print its figures on the seeded lines of their report (7, the seeded paper's); with a voucher of
 ''' 仮払消費税 (191, a consumption-tax element account) against 現金 the balance sheet prints that balance too.
@@ -30,7 +31,6 @@ Public Class M2KsKessanshoJobTests
                                     End If
                                     If f.Name = "frmZaiKsOutput" Then
                                         output = True
-                                        DirectCast(f.Controls.Find("optHyoshiKanjoshiki1", True).Single(), RadioButton).Checked = True
                                         BMenuJob.Press(f, 9)
                                         f.Close()
                                         Return True
@@ -63,6 +63,7 @@ Public Class M2KsKessanshoJobTests
         Assert.True(printed.Length = 1, "F9 printed " & printed.Length & " files")
         Dim text As String = File.ReadAllText(printed(0))
         Assert.Contains("TextBox YakuinText1", text)
+        Assert.Matches(New Regex(" KomonsakiName1: サンプル商事株式会社\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" KamokuName1: 普\s+通\s+預\s+金\r?\n(?:.*\r?\n)*?.* Kingaku: 110,000\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" KamokuName1: 仮\s+払\s+消\s+費\s+税\r?\n(?:.*\r?\n)*?.* Kingaku: 8,000\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" KamokuNameL1: 売\s+上\s+高\r?\n(?:.*\r?\n)*?.* KingakuL: 110,000\r?$", RegexOptions.Multiline), text)
