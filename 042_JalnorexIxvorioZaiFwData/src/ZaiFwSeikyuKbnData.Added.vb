@@ -66,10 +66,14 @@ Partial Public Class ZaiFwSeikyuKbnData
 	Public Property ZeiritsuValue() As Decimal
 
 	''' <summary>
-	''' コード (Nothing のとき請求区分なし), 画面項目名, 標準・問題ありの選択肢
+	''' コード (Nothing のとき請求区分なし), 画面項目名 (the list's item as 003 frmZaiMsKanjoKamokuInput saves it: code:name, spaces removed), 標準・問題ありの選択肢
 	''' </summary>
 	Public Property NCode() As String
-	Public Property SeikyuGamenKomokuName() As String = String.Empty
+	Public ReadOnly Property SeikyuGamenKomokuName() As String
+		Get
+			Return Me.Code & ":" & Me.MasterHyojiName
+		End Get
+	End Property
 	Public Property IsStandard() As Boolean
 	Public Property IsProblems() As Boolean
 

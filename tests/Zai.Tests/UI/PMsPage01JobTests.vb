@@ -13,12 +13,13 @@ Public Class PMsPage01JobTests
 
     ''' <summary>
     ''' 01-32: the account list shows its columns; the code typed into the head-search box moves to its row; a name typed
-    ''' over it is saved by 確認 and shown again when the screen is reopened from the menu; F9's print screen prints the
-    ''' account list (PDF) with the new name.
+    ''' over it is saved by 確認 and shown again when the screen is reopened from the menu, its billing class (請求) kept;
+    ''' F9's print screen prints the account list (PDF) with the new name.
     ''' </summary>
     <Fact>
     Public Sub AccountRenamedIsSavedAndTheListPrinted()
         Dim headers As String = Nothing, found As String = Nothing, shownAgain As String = Nothing
+        Dim billing As String = Nothing, billingAgain As String = Nothing
         Dim find = Function(screen As Form) As Sheet
                        Dim code As Control = screen.Controls.Find("uclAtamaDashiKamokuCode", True).Single()
                        code.Text = "131"
@@ -38,22 +39,26 @@ Public Class PMsPage01JobTests
                                                  headers = String.Join(",", Enumerable.Range(0, 3).Select(Function(i) sheet.Columns(i).Caption))
                                                  Dim row As Integer = sheet.ActivePosition.Row
                                                  found = sheet(1, row).Text & " " & sheet(2, row).Text
+                                                 billing = sheet(12, row).Text
                                                  TypeInto(sheet, row, 2, "普通預金Ａ")
                                                  DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
                                                  Application.DoEvents()
                                                  Dim again As Form = job.Open("mnuMsKanjoKamokuInput")
                                                  sheet = find(again)
                                                  shownAgain = sheet(2, sheet.ActivePosition.Row).Text
+                                                 billingAgain = sheet(12, sheet.ActivePosition.Row).Text
                                                  BMenuJob.Press(again, 9)
                                              End Sub))
         Finally
-            Db.Exec("UPDATE M_ZaiKanjoKamoku SET KamokuName = @p0, HyojiName = @p0 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuCode = 131", "普通預金")
+            Db.Exec("UPDATE M_ZaiKanjoKamoku SET KamokuName = @p0, HyojiName = @p0, SeikyuKbn = '2' WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuCode = 131", "普通預金")
             Db.Exec("DELETE FROM M_ZaiHistoryMaster WHERE JimushoID = '0001' AND NaibuID = 1 AND MasterKbn = '0' AND KamokuNaibuID = 2")
         End Try
         Assert.Empty(job.Errors)
         Assert.Equal("使用,科目コード,科目名", headers)
         Assert.Equal("131 普通預金", found)
         Assert.Equal("普通預金Ａ", shownAgain)
+        Assert.StartsWith("2 :", billing)
+        Assert.Equal(billing, billingAgain)
         Dim text As String = Assert.Single(reports)
         Assert.Contains("勘　定　科　目　一　覧　表", text)
         Assert.Contains("売上高", text)
