@@ -401,6 +401,18 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             End Get
         End Property
 
+        ''' <summary>
+        ''' 台紙を置いた派生画面(勘定科目ガイドの種別ボタンの下)では一覧を台紙に載せて表示します
+        ''' (画面全体に広げるとボタンが見出しと先頭行を隠します)。
+        ''' </summary>
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            If dgdBook.Location <> Point.Empty Then
+                dgdBook.Controls.Add(DgdGuide)
+                dgdBook.Visible = True
+            End If
+            MyBase.OnLoad(e)
+        End Sub
+
         ''' <summary>ガイドの対象(入力欄・シート)の下に画面を置きます</summary>
         Public Sub SetGuidePosition()
             If Guide Is Nothing Then Return

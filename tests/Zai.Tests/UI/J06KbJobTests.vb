@@ -54,6 +54,29 @@ Public Class J06KbJobTests
     End Sub
 
     ''' <summary>
+    ''' 06-31's account chooser (089 frmZaiFwKamokuGuideForm, shown as 科目コード takes the cursor) lists the accounts on its
+    ''' book under its kind buttons (全て 資産 ...): the list's header and first row (611) are not under the buttons.
+    ''' </summary>
+    <Fact>
+    Public Sub AccountChooserListsTheAccountsBelowItsKindButtons()
+        Dim first As String = Nothing, listTop As Integer, buttonsBottom As Integer
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuKbKoteihiHiritsuInput", Sub(screen)
+                                                 screen.Controls.Find("uclAtamadashiKamokuCode", True).Single().Focus()
+                                                 Application.DoEvents()
+                                                 Dim chooser As Form = Application.OpenForms.Cast(Of Form)().Single(Function(f) f.GetType().Name = "frmZaiFwKamokuGuideForm" AndAlso f.Visible)
+                                                 Dim list = DirectCast(chooser.Controls.Find("DgdGuide", True).Single(), GrapeCity.Win.ElTabelle.Sheet)
+                                                 first = list(0, 0).Text
+                                                 listTop = list.PointToScreen(System.Drawing.Point.Empty).Y
+                                                 Dim all As Control = chooser.Controls.Find("btnAll", True).Single()
+                                                 buttonsBottom = all.PointToScreen(New System.Drawing.Point(0, all.Height)).Y
+                                             End Sub)
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("611", first)
+        Assert.True(listTop >= buttonsBottom, "list top " & listTop & " under the kind buttons, whose bottom is " & buttonsBottom)
+    End Sub
+
+    ''' <summary>
     ''' 06-32 資金繰: 1000 typed in the first month of 売上代金回収 and 確認 save it, the screen opened again shows it; F9 opens
     ''' the print dialog within the screen, which prints the list with the amount (PDF, F9).
     ''' </summary>
