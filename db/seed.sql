@@ -302,8 +302,9 @@ INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, 
 -- income statement and manufacturing cost lines output (that page's first choices; with both off it says there is nothing
 -- to print, and 047 ZaiKaYosanKanriOutputCreateLogic reads no line of report 1); the
 -- closing statements' paper '0' 勘定式 (the first choice of 058 frmZaiFw2KessanYoshikiSettei), since 006 frmZaiKsOutput
--- shows its report choices by that value and refuses any other
-INSERT INTO M_ZaiOutputStyle (JimushoID, NaibuID, ShKeisanUchiZeigaiPLKamokuOutputKbn, ShisanhyoPaperKbn, ShisanhyoGyokanKbn, YosanKanriHyoPaperKbn, YosanKanriHyoSonnekiOutput, YosanKanriHyoSeizoOutput, KessanYoshiShuruiKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 0, N'1', N'0', N'0', 1, 1, N'0', N'zai01', N'2026-04-01');
+-- shows its report choices by that value and refuses any other; the equity statement's form '0' 横型 (the first choice of
+-- that screen's 出力形式), since 032 ZaiKsCreateChukanKessanBusinessLogic prints the statement only for a form it knows
+INSERT INTO M_ZaiOutputStyle (JimushoID, NaibuID, ShKeisanUchiZeigaiPLKamokuOutputKbn, ShisanhyoPaperKbn, ShisanhyoGyokanKbn, YosanKanriHyoPaperKbn, YosanKanriHyoSonnekiOutput, YosanKanriHyoSeizoOutput, KessanYoshiShuruiKbn, KessanOutPutTypeKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 0, N'1', N'0', N'0', 1, 1, N'0', N'0', N'zai01', N'2026-04-01');
 -- the comparison statements' styles at their style screens' first choices (058 frmZaiFw2GokiTaihi*YoshikiSettei,
 -- frmZaiFw2SankiHikakuSonnekiYoshikiSettei, frmZaiFw2BumonSankiHikakuSonnekiSettei, frmZaiFw2BumonNikiHikakuSonnekiSettei): closing
 -- entries included, yen, occurrence amounts, earlier periods at their year-end ('0', 032/087 read month 13), trend base the period
@@ -319,6 +320,10 @@ UPDATE M_ZaiOutputStyle SET KbHyoshiOutputKbn = 1, KbHyoshiName = N'経営分析
 INSERT INTO M_ZaiKessansho (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'zai01', N'2026-04-01');
 -- and its 23 equity lines (M_ZaiKessanshoKabunushi, Renban 1-23, nothing entered; Load totals rows 2-21 into row 22)
 INSERT INTO M_ZaiKessanshoKabunushi (JimushoID, NaibuID, Renban, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 1, N'zai01', N'2026-04-01'), (N'0001', 1, 2, N'zai01', N'2026-04-01'), (N'0001', 1, 3, N'zai01', N'2026-04-01'), (N'0001', 1, 4, N'zai01', N'2026-04-01'), (N'0001', 1, 5, N'zai01', N'2026-04-01'), (N'0001', 1, 6, N'zai01', N'2026-04-01'), (N'0001', 1, 7, N'zai01', N'2026-04-01'), (N'0001', 1, 8, N'zai01', N'2026-04-01'), (N'0001', 1, 9, N'zai01', N'2026-04-01'), (N'0001', 1, 10, N'zai01', N'2026-04-01'), (N'0001', 1, 11, N'zai01', N'2026-04-01'), (N'0001', 1, 12, N'zai01', N'2026-04-01'), (N'0001', 1, 13, N'zai01', N'2026-04-01'), (N'0001', 1, 14, N'zai01', N'2026-04-01'), (N'0001', 1, 15, N'zai01', N'2026-04-01'), (N'0001', 1, 16, N'zai01', N'2026-04-01'), (N'0001', 1, 17, N'zai01', N'2026-04-01'), (N'0001', 1, 18, N'zai01', N'2026-04-01'), (N'0001', 1, 19, N'zai01', N'2026-04-01'), (N'0001', 1, 20, N'zai01', N'2026-04-01'), (N'0001', 1, 21, N'zai01', N'2026-04-01'), (N'0001', 1, 22, N'zai01', N'2026-04-01'), (N'0001', 1, 23, N'zai01', N'2026-04-01');
+-- the names of the lines the equity page names (006 frmZaiKsKabunushiShihon: row 0 the opening balance it adds the
+-- year's changes to, row 1 the heading of the changes, row 21 their total, row 22 the closing balance; 031
+-- ZaiTransferLogic finds the opening and closing lines by these names); the other lines the user names
+UPDATE M_ZaiKessanshoKabunushi SET LineItemName = CASE Renban WHEN 1 THEN N'当期首残高' WHEN 2 THEN N'当期変動額' WHEN 22 THEN N'当期変動額合計' ELSE N'当期末残高' END WHERE JimushoID = N'0001' AND NaibuID = 1 AND Renban IN (1, 2, 22, 23);
 
 -- billing (invoice) kinds of the office, read by ZaiFwSeikyuKbnLogic: ControlKbn 0 plain, 2 transitional measure
 -- (the logic takes the transitional period from the ControlKbn 2/3 rows, so one is needed); no use outside the period

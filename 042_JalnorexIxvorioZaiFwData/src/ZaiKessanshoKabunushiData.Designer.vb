@@ -577,7 +577,7 @@ Partial Public Class ZaiKessanshoKabunushiData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overloads Function AddM_ZaiKessanshoKabunushiRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal Shihonkin As Decimal, ByVal ShihonJunbikin As Decimal, ByVal SonotaShihonjoyokin As Decimal, ByVal ShihonjoyokinGokei As Decimal, ByVal RiekiJunbikin As Decimal, ByVal Tsumitatekin1 As Decimal, ByVal Tsumitatekin2 As Decimal, ByVal KurinobeRiekiJoyokin As Decimal, ByVal RiekiJoyokinGokei As Decimal, ByVal JikoKabusiki As Decimal, ByVal KabunushiShihonGokei As Decimal, ByVal SonotaYukashokenHyokasagakukin As Decimal, ByVal KurinobeHedgeSonneki As Decimal, ByVal HyokaKansanSagakutoGokei As Decimal, ByVal ShinkabuYoyakuken As Decimal, ByVal JunShisanGokei As Decimal, ByVal Renban As Integer, ByVal LineItemName As String, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiKessanshoKabunushiRow
             Dim rowM_ZaiKessanshoKabunushiRow As M_ZaiKessanshoKabunushiRow = CType(Me.NewRow,M_ZaiKessanshoKabunushiRow)
-            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, Shihonkin, ShihonJunbikin, SonotaShihonjoyokin, ShihonjoyokinGokei, RiekiJunbikin, Tsumitatekin1, Tsumitatekin2, KurinobeRiekiJoyokin, RiekiJoyokinGokei, JikoKabusiki, KabunushiShihonGokei, SonotaYukashokenHyokasagakukin, KurinobeHedgeSonneki, HyokaKansanSagakutoGokei, ShinkabuYoyakuken, JunShisanGokei, Renban, LineItemName, RowVersion, LastUpdateUserID, LastUpdateTime}
+            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, Renban, RowVersion, LineItemName, Shihonkin, ShihonJunbikin, SonotaShihonjoyokin, ShihonjoyokinGokei, RiekiJunbikin, Tsumitatekin1, Tsumitatekin2, KurinobeRiekiJoyokin, RiekiJoyokinGokei, JikoKabusiki, KabunushiShihonGokei, SonotaYukashokenHyokasagakukin, KurinobeHedgeSonneki, HyokaKansanSagakutoGokei, ShinkabuYoyakuken, JunShisanGokei, LastUpdateUserID, LastUpdateTime}
             rowM_ZaiKessanshoKabunushiRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowM_ZaiKessanshoKabunushiRow)
             Return rowM_ZaiKessanshoKabunushiRow
@@ -628,10 +628,17 @@ Partial Public Class ZaiKessanshoKabunushiData
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
+            ' In the order 006 frmZaiKsKabunushiShihon reads and writes them by position (LineName 4, Sihonkin 5 to JunShisanGokei 20)
             Me.columnJimushoID = New Global.System.Data.DataColumn("JimushoID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnJimushoID)
             Me.columnNaibuID = New Global.System.Data.DataColumn("NaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNaibuID)
+            Me.columnRenban = New Global.System.Data.DataColumn("Renban", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRenban)
+            Me.columnRowVersion = New Global.System.Data.DataColumn("RowVersion", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRowVersion)
+            Me.columnLineItemName = New Global.System.Data.DataColumn("LineItemName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLineItemName)
             Me.columnShihonkin = New Global.System.Data.DataColumn("Shihonkin", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShihonkin)
             Me.columnShihonJunbikin = New Global.System.Data.DataColumn("ShihonJunbikin", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
@@ -664,12 +671,6 @@ Partial Public Class ZaiKessanshoKabunushiData
             MyBase.Columns.Add(Me.columnShinkabuYoyakuken)
             Me.columnJunShisanGokei = New Global.System.Data.DataColumn("JunShisanGokei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnJunShisanGokei)
-            Me.columnRenban = New Global.System.Data.DataColumn("Renban", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnRenban)
-            Me.columnLineItemName = New Global.System.Data.DataColumn("LineItemName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnLineItemName)
-            Me.columnRowVersion = New Global.System.Data.DataColumn("RowVersion", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnRowVersion)
             Me.columnLastUpdateUserID = New Global.System.Data.DataColumn("LastUpdateUserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLastUpdateUserID)
             Me.columnLastUpdateTime = New Global.System.Data.DataColumn("LastUpdateTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)

@@ -68,4 +68,69 @@ Public Class M2KsKessanshoJobTests
         Assert.Matches(New Regex(" KamokuNameL1: 売\s+上\s+高\r?\n(?:.*\r?\n)*?.* KingakuL: 110,000\r?$", RegexOptions.Multiline), text)
     End Sub
 
+    ''' <summary>
+    ''' With the client's equity-statement choice 0 (株主資本等変動計算書, as 01-31 saves it), 09-31's tree offers the page
+    ''' 株主資本等変動計算書の作成: its grid shows the statement's columns and lines; 1,000,000 typed as 資本金 of 当期首残高 and
+    ''' of 当期末残高, F9 (出力指示) with the statement to be output prints it with that amount.
+    ''' </summary>
+    <Fact>
+    Public Sub EquityStatementPageTakesAnAmountAndF9PrintsIt()
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
+        Directory.CreateDirectory(dir)
+        Dim before As String() = Directory.GetFiles(dir, "ZaiKsKessanshoOutputEdit-*")
+        Dim headers As String = Nothing
+        Dim lines As String = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name = "frmZaiKsInputShiji" Then
+                                        DirectCast(f.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 3
+                                        DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
+                                        Return True
+                                    End If
+                                    If f.Name = "frmZaiKsOutput" Then
+                                        DirectCast(f.Controls.Find("optHyoshiKanjoshiki1", True).Single(), RadioButton).Checked = True
+                                        DirectCast(f.Controls.Find("optKabunushiShihonshoKanjoshiki0", True).Single(), RadioButton).Checked = True
+                                        BMenuJob.Press(f, 9)
+                                        f.Close()
+                                        Return True
+                                    End If
+                                    Return False
+                                End Function)
+        Dim equity As Object()() = {New Object() {"M_ZaiBasicInfo", "KabunushiShihontoKeisanshoMakeKbn", "0"}}
+        Try
+            ClientSettings.Run(equity, Sub() job.Run("mnuKsKessanshoInput", Sub(screen)
+                                                                                Dim tree As TreeView = DirectCast(screen.Controls.Find("treBase", True).Single(), TreeView)
+                                                                                tree.SelectedNode = tree.Nodes.Find("kabunushi", True).Single()
+                                                                                Application.DoEvents()
+                                                                                Dim sheet As Jalnorex.Ixvorio.Framework.UI.JalnorexSheetEx = DirectCast(screen.Controls.Find("shtKessanshoKabunushi", True).Single(), Jalnorex.Ixvorio.Framework.UI.JalnorexSheetEx)
+                                                                                Dim view As DataGridView = sheet.Controls.OfType(Of DataGridView)().Single()
+                                                                                headers = String.Join("|", view.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText))
+                                                                                lines = String.Join("|", view.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).FormattedValue) & CStr(r.Cells(1).FormattedValue)))
+                                                                                For Each row As Integer In {0, 22}
+                                                                                    sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(2, row)
+                                                                                    sheet.EditState = True
+                                                                                    view.EditingControl.Text = "1000000"
+                                                                                    sheet.EditState = False
+                                                                                    Application.DoEvents()
+                                                                                Next
+                                                                                BMenuJob.Press(screen, 9)
+                                                                            End Sub))
+        Finally
+            Using con As SqlConnection = Connection.Create("Pap05DB")
+                con.Open()
+                J02GtOutputJobTests.Exec(con, "UPDATE M_ZaiKessanshoKabunushi SET Shihonkin = NULL, ShihonJunbikin = NULL, SonotaShihonjoyokin = NULL, ShihonjoyokinGokei = NULL, RiekiJunbikin = NULL, Tsumitatekin1 = NULL, Tsumitatekin2 = NULL, KurinobeRiekiJoyokin = NULL, RiekiJoyokinGokei = NULL, JikoKabusiki = NULL, KabunushiShihonGokei = NULL, SonotaYukashokenHyokasagakukin = NULL, KurinobeHedgeSonneki = NULL, HyokaKansanSagakutoGokei = NULL, ShinkabuYoyakuken = NULL, JunShisanGokei = NULL, LineItemName = CASE WHEN Renban IN (1, 2, 22, 23) THEN LineItemName END WHERE JimushoID = '0001' AND NaibuID = 1")
+            End Using
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.DoesNotContain(job.Messages, Function(m) m.Contains("エラー"))
+        Assert.Contains("資本金", headers)
+        Assert.Contains("その他資本剰余金", headers)
+        Assert.Contains("純資産合計", headers)
+        Assert.Contains("当期首残高", lines)
+        Dim printed As String() = Directory.GetFiles(dir, "ZaiKsKessanshoOutputEdit-*").Except(before).ToArray()
+        Assert.True(printed.Length = 1, "F9 printed " & printed.Length & " files")
+        Dim text As String = File.ReadAllText(printed(0))
+        Assert.Matches(New Regex(" KamokuNameL: 当期首残高\r?\n(?:.*\r?\n)*?.* Shihonkin: 1,000,000\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" KamokuNameL: 当期末残高\r?\n(?:.*\r?\n)*?.* Shihonkin: 1,000,000\r?$", RegexOptions.Multiline), text)
+    End Sub
+
 End Class
