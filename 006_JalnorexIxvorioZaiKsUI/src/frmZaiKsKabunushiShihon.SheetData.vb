@@ -4,7 +4,7 @@
 ' the line names (0 for rows 0, 1, 21, 22, else 1), the amounts A-P (2-17, named by the constants Sihonkin to
 ' JunShisanGokei; the totals D, I, K, N, P SumCell computes), with four header rows (the code renames (2, 0) and
 ' (12, 1) for layout "2", and reads and writes each column's name in row 3, F6 those of the two reserves 7 and 8).
-' The difference sheet is one row under the same columns.
+' The difference sheet is one row under the same columns, with the scroll bars of its book (none).
 Partial Public Class frmZaiKsKabunushiShihon
 
     ''' <summary>株主資本等変動計算書シートを23行18列で始めます</summary>
@@ -18,6 +18,7 @@ Partial Public Class frmZaiKsKabunushiShihon
         shtToukiHendouSagaku.MaxRows = 1
         shtToukiHendouSagaku.MaxColumns = names.Length
         shtToukiHendouSagaku.ColumnHeaders.Visible = False
+        shtToukiHendouSagaku.ScrollBars = dgdToukiHendouSagaku.ScrollBars
         shtKessanshoKabunushi.ColumnHeaders(AColumn, 0).Caption = "株主資本"
         shtKessanshoKabunushi.ColumnHeaders(LColumn, 0).Caption = "評価・換算差額等"
         shtKessanshoKabunushi.ColumnHeaders(BColumn, 1).Caption = "資本剰余金"

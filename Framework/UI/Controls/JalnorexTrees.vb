@@ -59,6 +59,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
         Public Sub New()
             MyBase.New()
+            ' the size the pages are laid out on (their fix guide ends at 850 x 595): anchored controls keep their distances to it
+            Me.Size = New Size(850, 595)
             btnAffirmation = New JalnorexButton()
             btnAffirmation.Name = "btnAffirmation"
             btnAffirmation.Text = "確認"
