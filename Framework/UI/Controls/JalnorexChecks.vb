@@ -9,6 +9,13 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Inherits Infragistics.Win.UltraWinEditors.UltraCheckEditor
         Implements ISupportInitialize
 
+        Public Sub New()
+            MyBase.New()
+            ' as JalnorexRadioButton: a caption taller than the box showed nothing under Mono; it is drawn as Windows does
+            Dim flags As Reflection.FieldInfo = GetType(System.Windows.Forms.ButtonBase).GetField("text_format_flags", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            If flags IsNot Nothing Then flags.SetValue(Me, CType(flags.GetValue(Me), TextFormatFlags) And Not TextFormatFlags.TextBoxControl)
+        End Sub
+
         ''' <summary>デザイナーの初期化の開始・終了(することはありません)</summary>
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
