@@ -155,7 +155,7 @@ Partial Public Class frmZaiMsRensoTekiyoInput
         If kbnOrString <> String.Empty Then
             seikyuKbnOfString = seikyuKbnData.FirstOrDefault( _
                             Function(seikyuKbnItem As Zai.Fw.Data.ZaiFwSeikyuKbnData) _
-                            seikyuKbnItem.SeikyuKbn = kbnOrString)
+                            seikyuKbnItem.MasterHyojiName = kbnOrString)
             If seikyuKbnOfString IsNot Nothing Then
                 returnString(2) = seikyuKbnOfString.SeikyuKbn
             End If

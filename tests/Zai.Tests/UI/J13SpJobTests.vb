@@ -78,11 +78,12 @@ Public Class J13SpJobTests
 
     ''' <summary>
     ''' 13-38 別顧問先からの摘要情報引用: the branch's number 1002 typed shows its name; with only 連想摘要情報 left checked, F10
-    ''' 開始 answered Yes quotes the branch's association summary of 売上高, which 01-34 摘要登録 shows for 511.
+    ''' 開始 answered Yes quotes the branch's association summary of 売上高, which 01-34 摘要登録 shows for 511; given the sales
+    ''' tax kind 10 and 確認, the line takes the billing kind such lines must hold (2 対象外) and the screen closes.
     ''' </summary>
     <Fact>
     Public Sub QuoteFromTheBranchBringsItsSummary()
-        Dim name As String = Nothing, shown As String = Nothing
+        Dim name As String = Nothing, shown As String = Nothing, closed As Boolean
         Dim job As New BMenuJob(Function(f) False)
         Try
             job.Run("mnuSpTekiyoInyoInfo", Sub(screen)
@@ -99,18 +100,26 @@ Public Class J13SpJobTests
                                                Dim code As Control = tekiyo.Controls.Find("uclKamokuCode", True).First()
                                                code.Text = "511"
                                                PMsPage01JobTests.Validated(code)
-                                               shown = DirectCast(tekiyo.Controls.Find("dgdRensoTekiyo", True).Single(), GrapeCity.Win.ElTabelle.MultiRowSheet)(0, 0, 0).Text
+                                               Dim list = DirectCast(tekiyo.Controls.Find("dgdRensoTekiyo", True).Single(), GrapeCity.Win.ElTabelle.MultiRowSheet)
+                                               shown = list(0, 0, 0).Text
+                                               ' The quoted line given the sales tax kind 10, then back to its summary and 確認.
+                                               PMsPage01JobTests.TypeInto(list, 0, 2, "10")
+                                               PMsPage01JobTests.TypeInto(list, 0, 0, shown)
+                                               DirectCast(tekiyo.Controls.Find("btnAffirmation", True).First(), Button).PerformClick()
+                                               Application.DoEvents()
+                                               tekiyo.Close()
+                                               Application.DoEvents()
+                                               closed = tekiyo.IsDisposed
                                            End Sub)
         Finally
             Db.Exec("DELETE FROM M_ZaiTekiyoRenso WHERE JimushoID = '0001' AND NaibuID = 1")
-            ' 01-34 refuses to close over the quoted line ("請求区分を選択してください。", its own check of the line's billing kind),
-            ' so its client lock stays behind.
-            Db.Exec("DELETE FROM T_FwkExclusion WHERE JimushoID = '0001' AND NaibuID = 1 AND DetailesFuncID = 'ZaiF'")
         End Try
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
         Assert.Contains("大阪支店", name)
         Assert.Contains(job.Messages, Function(m) m.Contains("処理が終了しました。"))
         Assert.Equal("大阪支店売上", shown)
+        Assert.DoesNotContain(job.Messages, Function(m) m.Contains("請求区分を選択してください。"))
+        Assert.True(closed, "01-34 did not close over the quoted summary")
     End Sub
 
 End Class

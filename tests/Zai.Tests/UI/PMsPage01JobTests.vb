@@ -96,7 +96,7 @@ Public Class PMsPage01JobTests
         Assert.Equal("使用,科目コード,科目名", headers)
         Assert.Equal("131 普通預金", found)
         Assert.Equal("普通預金Ａ", shownAgain)
-        Assert.StartsWith("2 :", billing)
+        Assert.StartsWith("0 :", billing)
         Assert.Equal(billing, billingAgain)
         Dim text As String = Assert.Single(reports)
         Assert.Contains("勘　定　科　目　一　覧　表", text)
