@@ -331,10 +331,12 @@ INSERT INTO M_ZaiKessanshoKabunushi (JimushoID, NaibuID, Renban, LastUpdateUserI
 -- ZaiTransferLogic finds the opening and closing lines by these names); the other lines the user names
 UPDATE M_ZaiKessanshoKabunushi SET LineItemName = CASE Renban WHEN 1 THEN N'当期首残高' WHEN 2 THEN N'当期変動額' WHEN 22 THEN N'当期変動額合計' ELSE N'当期末残高' END WHERE JimushoID = N'0001' AND NaibuID = 1 AND Renban IN (1, 2, 22, 23);
 
--- billing (invoice) kinds of the office, read by ZaiFwSeikyuKbnLogic: ControlKbn 0 plain, 2 transitional measure
+-- billing (invoice) kinds of the office, read by ZaiFwSeikyuKbnLogic: ControlKbn 0 plain, 2 transitional measure;
+-- SeikyuKbn 1 qualified invoice (the default on purchases), 2 not subject (what lines without invoices must hold, hidden
+-- from the masters' lists and first by Code, as 01-34 fills the first ControlKbn 0 kind there)
 -- (the logic takes the transitional period from the ControlKbn 2/3 rows, so one is needed); no use outside the period
 INSERT INTO M_ZaiSeikyuKbnInfo (JimushoID, SeikyuKbn, FromDate, ToDate, HyojiName, Name, Ryakusho, ControlKbn, Remarks, UseOutSide, IsMasterHide, MasterHyojiName, MasterName, MasterRyakusho, Code, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'1', N'1900-01-01', N'9999-12-31', N'適格', N'適格請求書', N'適格', N'0', N'', N'9999-12-31', 0, N'適格', N'適格請求書', N'適格', 1, N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiSeikyuKbnInfo (JimushoID, SeikyuKbn, FromDate, ToDate, HyojiName, Name, Ryakusho, ControlKbn, Remarks, UseOutSide, IsMasterHide, MasterHyojiName, MasterName, MasterRyakusho, Code, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'2', N'1900-01-01', N'9999-12-31', N'非適格', N'適格請求書なし', N'非適格', N'0', N'', N'9999-12-31', 0, N'非適格', N'適格請求書なし', N'非適格', 2, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiSeikyuKbnInfo (JimushoID, SeikyuKbn, FromDate, ToDate, HyojiName, Name, Ryakusho, ControlKbn, Remarks, UseOutSide, IsMasterHide, MasterHyojiName, MasterName, MasterRyakusho, Code, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'2', N'1900-01-01', N'9999-12-31', N'対象外', N'請求対象外', N'対象外', N'0', N'', N'9999-12-31', 1, N'対象外', N'請求対象外', N'対象外', 0, N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiSeikyuKbnInfo (JimushoID, SeikyuKbn, FromDate, ToDate, HyojiName, Name, Ryakusho, ControlKbn, Remarks, UseOutSide, IsMasterHide, MasterHyojiName, MasterName, MasterRyakusho, Code, Keikasochi, KeikasochiTekiyoDate, KeikasochiKigenFrom, KeikasochiKigenTo, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'3', N'2023-10-01', N'2026-09-30', N'経過措置', N'経過措置(80%)', N'経過', N'2', N'', N'9999-12-31', 0, N'経過措置', N'経過措置(80%)', N'経過', 3, N'1', N'2023-10-01', N'2023-10-01', N'2026-09-30', N'zai01', N'2026-04-01');
 
 -- report and word names of the project screens (062 frmZaiPjOutputNameInput reads row 0), as their screens title them
