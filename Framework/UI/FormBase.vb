@@ -171,6 +171,16 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             End Get
         End Property
 
+        ''' <summary>
+        ''' 画面をフォントに合わせて拡大します。Mono の Form は拡大した大きさを Size に設定し、ClientSize で最後に設定された
+        ''' 大きさ(Designer の大きさ)を覚えたままにして、後でメニューバーを付けると(Menu)その大きさに戻します(中のコントロールは
+        ''' 拡大したまま画面の外に出ます)。拡大したクライアントの大きさを ClientSize として設定し直します
+        ''' </summary>
+        Protected Overrides Sub ScaleCore(ByVal dx As Single, ByVal dy As Single)
+            MyBase.ScaleCore(dx, dy)
+            Me.ClientSize = Me.ClientSize
+        End Sub
+
         Protected Overrides Sub OnLoad(e As EventArgs)
             If m_DesignSize.IsEmpty Then m_DesignSize = Me.Size
             If String.IsNullOrEmpty(FormID) Then FormID = Me.GetType().Name

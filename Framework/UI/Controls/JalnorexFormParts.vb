@@ -156,6 +156,12 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             LayoutParts()
         End Sub
 
+        ''' <summary>画面と一緒に拡大します。拡大で大きさが変わると部品は OnResize で並べ直された後にもう一度拡大されるので、拡大の後に並べ直します</summary>
+        Protected Overrides Sub ScaleCore(ByVal dx As Single, ByVal dy As Single)
+            MyBase.ScaleCore(dx, dy)
+            LayoutParts()
+        End Sub
+
         Protected Overrides Sub OnParentChanged(e As EventArgs)
             MyBase.OnParentChanged(e)
             Dim f As FormBase = TryCast(Me.FindForm(), FormBase)

@@ -109,6 +109,28 @@ Public Class U2AcrossScreensTests
     End Sub
 
     ''' <summary>
+    ''' 02-31 journal entry, which sets its menu bar on opening: the month buttons to 翌6月, the input's 摘要 box, its 確認
+    ''' button and the header's fiscal year lie inside the screen's client area.
+    ''' </summary>
+    <Fact>
+    Public Sub TheJournalScreenShowsItsInputAndConfirmButton()
+        Dim outside As New List(Of String)()
+        Call New BMenuJob(Function(f) False).Run("mnuSwShiwakeInput", Sub(screen)
+                                                                          Dim area As Drawing.Rectangle = screen.RectangleToScreen(screen.ClientRectangle)
+                                                                          Dim header As Control = screen.Controls.Find("uclBaseHeader", True).Single()
+                                                                          Dim parts As New List(Of Control) From {
+                                                                              screen.Controls.Find("GetsujiSelector1", True).Single().Controls.Find("Button16", True).Single(),
+                                                                              screen.Controls.Find("uclTekiyo", True).Single(),
+                                                                              screen.Controls.Find("btnBaseAffirmation", True).Single(),
+                                                                              header.Controls.Cast(Of Control)().Single(Function(l) l.Text.Contains("2027/03/31"))}
+                                                                          For Each part As Control In parts
+                                                                              If Not area.Contains(part.RectangleToScreen(part.ClientRectangle)) Then outside.Add(part.Text & " outside the screen")
+                                                                          Next
+                                                                      End Sub)
+        Assert.True(outside.Count = 0, String.Join(", ", outside))
+    End Sub
+
+    ''' <summary>
     ''' The report list of print screens names their reports in words, one copy each: 04-53 annual daily totals (the list's
     ''' own default), 03-32 consumption-tax breakdown (the copies its Load sets), 02-35 check list and 02-52 / 02-53 ledgers
     ''' (named by their paper).
