@@ -184,10 +184,11 @@ Public Class U2AcrossScreensTests
     ''' Grids head their columns in words: 13-31 branch merge (its list of clients to merge and the client-select dialog of
     ''' 顧問先追加), 13-41 recovery, 13-51 extraction titles, 13-52 extraction, the voucher list of 02-31 journal entry and
     ''' the items to verify of 02-34 voucher verification, each opened from its menu button, and the code-summary page of
-    ''' 01-34 summaries.
+    ''' 01-34 summaries. The balances the verification works out on opening are removed after, as none stood before.
     ''' </summary>
     <Fact>
     Public Sub GridsHeadTheirColumnsInWords()
+        Dim balances As Integer = CInt(Db.Scalar("SELECT COUNT(*) FROM M_ZaiKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1"))
         Dim missing As New List(Of String)()
         Dim dialogSeen As Boolean
         Dim merge As New BMenuJob(Function(f)
@@ -213,6 +214,7 @@ Public Class U2AcrossScreensTests
                                           missing.AddRange(Unheaded(screen, grid))
                                       Next
                                   End Sub)
+            If balances = 0 Then Db.Exec("DELETE FROM M_ZaiKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1")
             missing.AddRange(opened.Errors.Where(Function(x) x.StartsWith(job.Item1)))
         Next
         Dim tekiyo As New BMenuJob(Function(f) False)
