@@ -172,6 +172,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
     ''' <summary>
     ''' 画面下部の固定ガイド。FixGuideString の説明文を表示します。
+    ''' 既定では画面の下端(ファンクションキー領域の上)に付きます(画面は付けない時だけ Dock = None と書いています)。
     ''' </summary>
     Public Class JalnorexFixGuide
         Inherits System.Windows.Forms.UserControl
@@ -182,6 +183,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Public Sub New()
             MyBase.New()
             Me.TabStop = False
+            Me.Dock = DockStyle.Bottom
             lblGuide.AutoSize = False
             lblGuide.Dock = DockStyle.Fill
             lblGuide.TextAlign = ContentAlignment.TopLeft

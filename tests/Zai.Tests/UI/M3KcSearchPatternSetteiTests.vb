@@ -44,4 +44,38 @@ Public Class M3KcSearchPatternSetteiTests
         Assert.True(failure Is Nothing, failure)
     End Sub
 
+    ''' <summary>
+    ''' From 10-41's menu button, the first row's 設定: a pattern name typed, 確認へ (F10) takes the user to the 確認
+    ''' button, which is in view (not under the input panel), and pressing it stores the pattern: 10-41 lists it.
+    ''' </summary>
+    <Fact>
+    Public Sub KakuninHeSavesTheTypedPattern()
+        Dim focused As String = Nothing, atButton As String = Nothing, listed As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            job.Run("mnuKcShiwakeErrorCheckShiji", Sub(screen)
+                                                       Dim sheet As Control = screen.Controls.Find("shtSearchPattern", True).Single()
+                                                       BMenuJob.Click(sheet, 2, 0)
+                                                       Dim setting As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "frmZaiKcShiwakeErrorSearchPatternSettei" AndAlso Not f.IsDisposed)
+                                                       If setting Is Nothing Then Return
+                                                       BMenuJob.Type(setting.Controls.Find("txtSearchPatternName", True).Single(), "K41高額")
+                                                       BMenuJob.Press(setting, 10)
+                                                       Dim button As Control = setting.ActiveControl
+                                                       focused = button?.Name
+                                                       If button Is Nothing Then Return
+                                                       Dim centre As System.Drawing.Point = setting.PointToClient(button.PointToScreen(New System.Drawing.Point(button.Width \ 2, button.Height \ 2)))
+                                                       atButton = setting.GetChildAtPoint(centre, GetChildAtPointSkip.Invisible)?.Name
+                                                       DirectCast(button, Button).PerformClick()
+                                                       Application.DoEvents()
+                                                       listed = DirectCast(sheet, GrapeCity.Win.ElTabelle.Sheet)(1, 0).Text
+                                                   End Sub)
+        Finally
+            PMsPage01JobTests.Exec("DELETE FROM M_ZaiShiwakeErrCheck WHERE JimushoID = '0001' AND NaibuID = 1")
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("btnBaseAffirmation", focused)
+        Assert.Equal("btnBaseAffirmation", atButton)
+        Assert.Equal("K41高額", listed)
+    End Sub
+
 End Class
