@@ -84,4 +84,24 @@ Public Class CMsShiwakeJishoListTests
         Assert.Equal("name abc, reading abc", "name " & name & ", reading " & reading)
     End Sub
 
+    ''' <summary>01-36: 設定 on the list's first line opens the entry screen with its whole line in view, up to the last cell (登録番号) and its クリア.</summary>
+    <Fact>
+    Public Sub TheEntryLineShowsUpToItsLastCell()
+        Dim outside As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuMsShiwakeJishoList", Sub(frm)
+                                             BMenuJob.Click(frm.Controls.Find("dgdShiwakeJisho", True)(0), 3, 0)
+                                             Dim entry As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "frmZaiMsShiwakeJishoZaimu2Input" AndAlso Not f.IsDisposed)
+                                             If entry Is Nothing Then Return
+                                             outside = String.Join(", ", {"txtInvoiceNumber", "btnClear", "lblTekiyo"}.Where(Function(n)
+                                                                                                                                  Dim c As Control = entry.Controls.Find(n, True)(0)
+                                                                                                                                  Return Not entry.ClientRectangle.Contains(entry.RectangleToClient(c.RectangleToScreen(c.ClientRectangle)))
+                                                                                                                              End Function))
+                                             entry.Close()
+                                             Application.DoEvents()
+                                         End Sub)
+        Assert.Empty(job.Errors)
+        Assert.True(outside = "", "out of view: " & outside)
+    End Sub
+
 End Class
