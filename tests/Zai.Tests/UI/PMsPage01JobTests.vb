@@ -173,6 +173,32 @@ Public Class PMsPage01JobTests
         Assert.Equal(12345D, CDec(stored))
     End Sub
 
+    ''' <summary>01-38: an amount typed into a month's cell of the budget is shown with thousands separators.</summary>
+    <Fact>
+    Public Sub TypedBudgetAmountIsShownWithSeparators()
+        Dim shown As Object = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            job.Run("mnuMsNenkanYosanInput", Sub(screen)
+                                                 Dim sheet = DirectCast(screen.Controls.Find("shtYosan", True).Single(), Sheet)
+                                                 Dim view As DataGridView = BMenuJob.GridView(sheet)
+                                                 Dim r As Integer = Enumerable.Range(0, sheet.MaxRows).First(Function(i) sheet(0, i).Text = "511")
+                                                 sheet.ActivePosition = New Position(3, r)
+                                                 sheet.EditState = True
+                                                 view.EditingControl.Text = "1200000"
+                                                 sheet.EditState = False
+                                                 Application.DoEvents()
+                                                 shown = view.Rows(r).Cells(3).FormattedValue
+                                                 screen.Close()
+                                                 Application.DoEvents()
+                                             End Sub)
+        Finally
+            Exec("DELETE FROM M_ZaiYosan WHERE JimushoID = '0001' AND NaibuID = 1")
+        End Try
+        Assert.Empty(job.Errors)
+        Assert.Equal("1,200,000", shown)
+    End Sub
+
     ''' <summary>01-40: a mark typed into the first box is stored when the screen is confirmed (the client's marks start unnamed).</summary>
     <Fact>
     Public Sub TypedConfirmationMarkIsSaved()
