@@ -69,6 +69,12 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Dim flags As Reflection.FieldInfo = GetType(System.Windows.Forms.ButtonBase).GetField("text_format_flags", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             If flags IsNot Nothing Then flags.SetValue(Me, CType(flags.GetValue(Me), TextFormatFlags) And Not TextFormatFlags.TextBoxControl)
         End Sub
+
+        ''' <summary>A click takes the focus, as on Windows, also on the button already checked (so the screen's keys reach it again)</summary>
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            If e.Button = MouseButtons.Left AndAlso Not Me.Focused AndAlso Me.CanFocus Then Me.Focus()
+            MyBase.OnMouseDown(e)
+        End Sub
     End Class
 
 End Namespace
