@@ -40,6 +40,33 @@ Public Class U2AcrossScreensTests
         Assert.Equal({CObj(6D), CObj(6D)}, kept.ToArray())
     End Sub
 
+    ''' <summary>The month dialogs before 09-31 and 02-38: the popup of the focused month box leaves OK and キャンセル uncovered.</summary>
+    <Fact>
+    Public Sub ThePopupLeavesTheMonthDialogsButtonsUncovered()
+        Dim covered As New List(Of String)()
+        Dim shown As Integer
+        For Each menu As String() In {({"mnuKsKessanshoInput", "frmZaiKsInputShiji", "uclFromOutputMonth"}), ({"mnuSwJidoTanaoroshiKeisan", "frmZaiSwJidoTanaoroshiTsukiShitei", "uclFromShoriTsuki"})}
+            Dim job As New BMenuJob(Function(f)
+                                        If f.Name <> menu(1) Then Return False
+                                        f.Controls.Find(menu(2), True).Single().Controls.Find("txtTsukiAppoint", True).Single().Focus()
+                                        Application.DoEvents()
+                                        For Each popup In Application.OpenForms.OfType(Of JalnorexGuideForm2)().Where(Function(p) p.Visible).ToList()
+                                            shown += 1
+                                            For Each name As String In {"btnOK", "btnCancel"}
+                                                Dim button As Control = f.Controls.Find(name, True).Single()
+                                                If popup.Bounds.IntersectsWith(button.RectangleToScreen(button.ClientRectangle)) Then covered.Add(menu(1) & " " & name)
+                                            Next
+                                        Next
+                                        DirectCast(f.Controls.Find("btnCancel", True).Single(), Button).PerformClick()
+                                        Return True
+                                    End Function)
+            job.Run(menu(0), Sub(screen)
+                             End Sub)
+        Next
+        Assert.Equal(2, shown)
+        Assert.Empty(covered)
+    End Sub
+
     ''' <summary>
     ''' The function-key bar fits its form: on the menu and on a screen the menu opens (02-37 daily total, scaled to its
     ''' font as the menu is), every key lies inside the bar and the bar inside the form's client area.
