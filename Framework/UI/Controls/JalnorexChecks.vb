@@ -11,9 +11,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
         Public Sub New()
             MyBase.New()
-            ' as JalnorexRadioButton: a caption taller than the box showed nothing under Mono; it is drawn as Windows does
-            Dim flags As Reflection.FieldInfo = GetType(System.Windows.Forms.ButtonBase).GetField("text_format_flags", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            If flags IsNot Nothing Then flags.SetValue(Me, CType(flags.GetValue(Me), TextFormatFlags) And Not TextFormatFlags.TextBoxControl)
+            ' as JalnorexRadioButton: a caption taller than the box showed nothing under Mono
+            JalnorexRadioButton.DrawCaptionAsWindows(Me)
         End Sub
 
         ''' <summary>デザイナーの初期化の開始・終了(することはありません)</summary>
@@ -64,10 +63,16 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
         Public Sub New()
             MyBase.New()
-            ' Mono's button draws its caption as a text box's (TextBoxControl: whole lines only, as its Label, see JalnorexLabel):
-            ' a caption taller than the button, or wrapped past its height, showed nothing at all. It draws it as Windows does.
-            Dim flags As Reflection.FieldInfo = GetType(System.Windows.Forms.ButtonBase).GetField("text_format_flags", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            If flags IsNot Nothing Then flags.SetValue(Me, CType(flags.GetValue(Me), TextFormatFlags) And Not TextFormatFlags.TextBoxControl)
+            DrawCaptionAsWindows(Me)
+        End Sub
+
+        ''' <summary>
+        ''' Mono's button draws its caption as a text box's (TextBoxControl: whole lines only, as its Label, see JalnorexLabel):
+        ''' a caption taller than the button, or wrapped past its height, showed nothing at all. It is drawn as Windows does.
+        ''' </summary>
+        Friend Shared Sub DrawCaptionAsWindows(ByVal button As ButtonBase)
+            Dim flags As Reflection.FieldInfo = GetType(ButtonBase).GetField("text_format_flags", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            If flags IsNot Nothing Then flags.SetValue(button, CType(flags.GetValue(button), TextFormatFlags) And Not TextFormatFlags.TextBoxControl)
         End Sub
 
         ''' <summary>A click takes the focus, as on Windows, also on the button already checked (so the screen's keys reach it again)</summary>
