@@ -1,4 +1,4 @@
-﻿' Stand-in for the Infragistics tree, tab and tool-tip types, written for this project from the
+' Stand-in for the Infragistics tree, tab and tool-tip types, written for this project from the
 ' way its files call them (not the vendor's code). The tree derives from the Windows Forms TreeView
 ' (the tab control is in UltraWinTabControl.vb); the tool-tip manager uses a Windows Forms ToolTip.
 Namespace Infragistics.Win.UltraWinTree
