@@ -8,16 +8,14 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' client's budget control table of page 07 (07-31 mnuKaYosanKanriOutput, report ZaiKaYosanKanriOutputEditControl).
 ''' April of the current year printed (PDF) shows the test's department (on the department outputs) and its April
 ''' voucher (支払手数料 to 現金; 07-31 in thousand yen, its style's unit). The income statement's range is chosen as the
-''' departments under their parents (its first choice, the summary targets, holds none). The test writes what the user sets up first: the department, and a line of the
-''' income statement (report 1, section 3) holding 支払手数料, as the report order (M_ZaiChohyoOrder with its account,
-''' M_ZaiChohyoInyoKamoku, which the view V_ZaiChohyoOrderEx joins) holds it; all is removed at the end.
+''' departments under their parents (its first choice, the summary targets, holds none). 支払手数料 prints on its seeded
+''' line of the income statement (report 1, section 3). The test writes the department and its voucher, removed at the end.
 ''' </summary>
 <Collection("Database")>
 Public Class BBmRengetsuYosanKanriJobTests
 
     Private Const BumonNaibuID As Integer = 99601
     Private Const SerialNumber As Integer = 99601
-    Private Const Renban As Integer = 9960
 
     <Theory>
     <InlineData("mnuBmSonnekiOutput", "ZaiBmSonnekiOutputEditControl", "B60部門", "6,060", True)>
@@ -33,8 +31,6 @@ Public Class BBmRengetsuYosanKanriJobTests
                     Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, @p0, 'B60', N'B60部門', '', '0', '0', '0', '0', 1)", BumonNaibuID)
                     Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 7, @p2, 6060, 1, 6060, 6060)",
                             SerialNumber, New Date(2026, 4, 20), BumonNaibuID)
-                    Db.Exec("INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, ZeroOutputKbn, KingakuOutputKbn) VALUES ('0001', 1, 1, 3, @p0, '0', 'P', '0', '0', '0', '0', 1)", Renban)
-                    Db.Exec("INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, InyoKamokuKbn, InyoKamokuNaibuID) VALUES ('0001', 1, 1, 3, @p0, '0', 7)", Renban)
                     reports = Printed.Reports(report, Sub() job.Run(menuID, Sub(screen)
                                                                                DirectCast(screen.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
                                                                                DirectCast(screen.Controls.Find("uclToOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
@@ -44,9 +40,6 @@ Public Class BBmRengetsuYosanKanriJobTests
                                                                                BMenuJob.Press(screen, 9)
                                                                            End Sub))
                 Finally
-                    For Each table As String In {"M_ZaiChohyoOrder WHERE Renban", "M_ZaiChohyoInyoKamoku WHERE GyoRenban"}
-                        Db.Exec("DELETE FROM " & table & " = @p0 AND JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 1", Renban)
-                    Next
                     Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber)
                     Db.Exec("DELETE FROM M_ZaiBumonKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID)
                     Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID)
