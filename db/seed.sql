@@ -1492,6 +1492,16 @@ SELECT JimushoID, NaibuID, 8, CASE HyoKbn WHEN 3 THEN 4 ELSE HyoKbn END, Renban,
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT JimushoID, NaibuID, 8, CASE HyoKbn WHEN 3 THEN 4 ELSE HyoKbn END, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime
   FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 5;
+-- The tables of reports 1 and 5 (M_ZaiChohyoHyoKbn), the tabs of their 設定 screen in 13-61 (019 frmZaiSpChohyobetsuSettei
+-- InitHyoKbnTabSettei: one tab per table, "HyoKbn.HyoKbnName", keyed by its position, so the tables run from 1): the three
+-- tables their lines above fill, named as the trial balance titles them (063 ZaiGtHokokushikiShisanhyoA4OutputEdit)
+INSERT INTO M_ZaiChohyoHyoKbn (JimushoID, ChohyoNumber, HyoKbn, HyoKbnName, LastUpdateUserID, LastUpdateTime) VALUES
+       (N'0001', 1, N'1', N'貸借対照表(資産の部)', N'zai01', N'2026-04-01'),
+       (N'0001', 1, N'2', N'貸借対照表(負債・純資産の部)', N'zai01', N'2026-04-01'),
+       (N'0001', 1, N'3', N'損益計算書', N'zai01', N'2026-04-01'),
+       (N'0001', 5, N'1', N'貸借対照表(資産の部)', N'zai01', N'2026-04-01'),
+       (N'0001', 5, N'2', N'貸借対照表(負債・純資産の部)', N'zai01', N'2026-04-01'),
+       (N'0001', 5, N'3', N'損益計算書', N'zai01', N'2026-04-01');
 -- the e-Tax accounts of the CSV closing statements (M_ZaiEtaxKanjoKamoku, 032 ZaiKsCSVKessanshoBusinessLogic and 006
 -- frmZaiKsCSVKessanshoMappingInput): the plainest list for industry 10 (一般商工業, the mapping screen's combo), the
 -- balance sheet's categories A.., the income statement's D.., each headed by its InputNumber 0 row (the screen's tree root);

@@ -281,29 +281,11 @@ Partial Public Class ZaiChohyoInyoKamokuData
         
         Private columnGyoRenban As Global.System.Data.DataColumn
         
-        Private columnKousinKbn As Global.System.Data.DataColumn
-        
-        Private columnShiyoKbn As Global.System.Data.DataColumn
-        
         Private columnChohyoNumber As Global.System.Data.DataColumn
         
         Private columnInyoKamokuKbn As Global.System.Data.DataColumn
         
         Private columnInyoKamokuNaibuID As Global.System.Data.DataColumn
-        
-        Private columnDisplayGyoRenbanOn As Global.System.Data.DataColumn
-        
-        Private columnKamokuCode As Global.System.Data.DataColumn
-        
-        Private columnKamokuCodeChar As Global.System.Data.DataColumn
-        
-        Private columnDisplayGyoRenbanOff As Global.System.Data.DataColumn
-        
-        Private columnColumnOff As Global.System.Data.DataColumn
-        
-        Private columnColumnOn As Global.System.Data.DataColumn
-        
-        Private columnChohyoKamokuName As Global.System.Data.DataColumn
         
         Private columnKamokuTaikeiNaibuID As Global.System.Data.DataColumn
         
@@ -382,22 +364,6 @@ Partial Public Class ZaiChohyoInyoKamokuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property KousinKbnColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnKousinKbn
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property ShiyoKbnColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnShiyoKbn
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property ChohyoNumberColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnChohyoNumber
@@ -417,62 +383,6 @@ Partial Public Class ZaiChohyoInyoKamokuData
         Public ReadOnly Property InyoKamokuNaibuIDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnInyoKamokuNaibuID
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property DisplayGyoRenbanOnColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDisplayGyoRenbanOn
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property KamokuCodeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnKamokuCode
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property KamokuCodeCharColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnKamokuCodeChar
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property DisplayGyoRenbanOffColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDisplayGyoRenbanOff
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property ColumnOffColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnColumnOff
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property ColumnOnColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnColumnOn
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property ChohyoKamokuNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnChohyoKamokuName
             End Get
         End Property
         
@@ -545,9 +455,9 @@ Partial Public Class ZaiChohyoInyoKamokuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddM_ZaiChohyoInyoKamokuRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal HyoKbn As Integer, ByVal GyoRenban As Integer, ByVal KousinKbn As String, ByVal ShiyoKbn As String, ByVal ChohyoNumber As Integer, ByVal InyoKamokuKbn As String, ByVal InyoKamokuNaibuID As Integer, ByVal DisplayGyoRenbanOn As String, ByVal KamokuCode As Integer, ByVal KamokuCodeChar As String, ByVal DisplayGyoRenbanOff As String, ByVal ColumnOff As String, ByVal ColumnOn As String, ByVal ChohyoKamokuName As String, ByVal KamokuTaikeiNaibuID As Integer, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiChohyoInyoKamokuRow
+        Public Overloads Function AddM_ZaiChohyoInyoKamokuRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal HyoKbn As Integer, ByVal GyoRenban As Integer, ByVal ChohyoNumber As Integer, ByVal InyoKamokuKbn As String, ByVal InyoKamokuNaibuID As Integer, ByVal KamokuTaikeiNaibuID As Integer, ByVal RowVersion() As Byte, ByVal LastUpdateUserID As String, ByVal LastUpdateTime As Date) As M_ZaiChohyoInyoKamokuRow
             Dim rowM_ZaiChohyoInyoKamokuRow As M_ZaiChohyoInyoKamokuRow = CType(Me.NewRow,M_ZaiChohyoInyoKamokuRow)
-            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, HyoKbn, GyoRenban, KousinKbn, ShiyoKbn, ChohyoNumber, InyoKamokuKbn, InyoKamokuNaibuID, DisplayGyoRenbanOn, KamokuCode, KamokuCodeChar, DisplayGyoRenbanOff, ColumnOff, ColumnOn, ChohyoKamokuName, KamokuTaikeiNaibuID, RowVersion, LastUpdateUserID, LastUpdateTime}
+            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, HyoKbn, GyoRenban, ChohyoNumber, InyoKamokuKbn, InyoKamokuNaibuID, KamokuTaikeiNaibuID, RowVersion, LastUpdateUserID, LastUpdateTime}
             rowM_ZaiChohyoInyoKamokuRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowM_ZaiChohyoInyoKamokuRow)
             Return rowM_ZaiChohyoInyoKamokuRow
@@ -574,18 +484,9 @@ Partial Public Class ZaiChohyoInyoKamokuData
             Me.columnNaibuID = MyBase.Columns("NaibuID")
             Me.columnHyoKbn = MyBase.Columns("HyoKbn")
             Me.columnGyoRenban = MyBase.Columns("GyoRenban")
-            Me.columnKousinKbn = MyBase.Columns("KousinKbn")
-            Me.columnShiyoKbn = MyBase.Columns("ShiyoKbn")
             Me.columnChohyoNumber = MyBase.Columns("ChohyoNumber")
             Me.columnInyoKamokuKbn = MyBase.Columns("InyoKamokuKbn")
             Me.columnInyoKamokuNaibuID = MyBase.Columns("InyoKamokuNaibuID")
-            Me.columnDisplayGyoRenbanOn = MyBase.Columns("DisplayGyoRenbanOn")
-            Me.columnKamokuCode = MyBase.Columns("KamokuCode")
-            Me.columnKamokuCodeChar = MyBase.Columns("KamokuCodeChar")
-            Me.columnDisplayGyoRenbanOff = MyBase.Columns("DisplayGyoRenbanOff")
-            Me.columnColumnOff = MyBase.Columns("ColumnOff")
-            Me.columnColumnOn = MyBase.Columns("ColumnOn")
-            Me.columnChohyoKamokuName = MyBase.Columns("ChohyoKamokuName")
             Me.columnKamokuTaikeiNaibuID = MyBase.Columns("KamokuTaikeiNaibuID")
             Me.columnRowVersion = MyBase.Columns("RowVersion")
             Me.columnLastUpdateUserID = MyBase.Columns("LastUpdateUserID")
@@ -603,30 +504,12 @@ Partial Public Class ZaiChohyoInyoKamokuData
             MyBase.Columns.Add(Me.columnHyoKbn)
             Me.columnGyoRenban = New Global.System.Data.DataColumn("GyoRenban", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGyoRenban)
-            Me.columnKousinKbn = New Global.System.Data.DataColumn("KousinKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKousinKbn)
-            Me.columnShiyoKbn = New Global.System.Data.DataColumn("ShiyoKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnShiyoKbn)
             Me.columnChohyoNumber = New Global.System.Data.DataColumn("ChohyoNumber", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnChohyoNumber)
             Me.columnInyoKamokuKbn = New Global.System.Data.DataColumn("InyoKamokuKbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnInyoKamokuKbn)
             Me.columnInyoKamokuNaibuID = New Global.System.Data.DataColumn("InyoKamokuNaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnInyoKamokuNaibuID)
-            Me.columnDisplayGyoRenbanOn = New Global.System.Data.DataColumn("DisplayGyoRenbanOn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDisplayGyoRenbanOn)
-            Me.columnKamokuCode = New Global.System.Data.DataColumn("KamokuCode", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKamokuCode)
-            Me.columnKamokuCodeChar = New Global.System.Data.DataColumn("KamokuCodeChar", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKamokuCodeChar)
-            Me.columnDisplayGyoRenbanOff = New Global.System.Data.DataColumn("DisplayGyoRenbanOff", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDisplayGyoRenbanOff)
-            Me.columnColumnOff = New Global.System.Data.DataColumn("ColumnOff", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnColumnOff)
-            Me.columnColumnOn = New Global.System.Data.DataColumn("ColumnOn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnColumnOn)
-            Me.columnChohyoKamokuName = New Global.System.Data.DataColumn("ChohyoKamokuName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnChohyoKamokuName)
             Me.columnKamokuTaikeiNaibuID = New Global.System.Data.DataColumn("KamokuTaikeiNaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamokuTaikeiNaibuID)
             Me.columnRowVersion = New Global.System.Data.DataColumn("RowVersion", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
@@ -873,54 +756,6 @@ Partial Public Class ZaiChohyoInyoKamokuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NKousinKbn() As Object
-            Get
-                Return Me(Me.tableM_ZaiChohyoInyoKamoku.KousinKbnColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableM_ZaiChohyoInyoKamoku.KousinKbnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property KousinKbn() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiChohyoInyoKamoku.KousinKbnColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiChohyoInyoKamoku' にある列 'KousinKbn' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableM_ZaiChohyoInyoKamoku.KousinKbnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NShiyoKbn() As Object
-            Get
-                Return Me(Me.tableM_ZaiChohyoInyoKamoku.ShiyoKbnColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableM_ZaiChohyoInyoKamoku.ShiyoKbnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property ShiyoKbn() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiChohyoInyoKamoku.ShiyoKbnColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiChohyoInyoKamoku' にある列 'ShiyoKbn' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableM_ZaiChohyoInyoKamoku.ShiyoKbnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property NChohyoNumber() As Object
             Get
                 Return Me(Me.tableM_ZaiChohyoInyoKamoku.ChohyoNumberColumn.ColumnName)
@@ -988,174 +823,6 @@ Partial Public Class ZaiChohyoInyoKamokuData
             End Get
             Set
                 Me(Me.tableM_ZaiChohyoInyoKamoku.InyoKamokuNaibuIDColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NDisplayGyoRenbanOn() As Object
-            Get
-                Return Me(Me.tableM_ZaiChohyoInyoKamoku.DisplayGyoRenbanOnColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableM_ZaiChohyoInyoKamoku.DisplayGyoRenbanOnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property DisplayGyoRenbanOn() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiChohyoInyoKamoku.DisplayGyoRenbanOnColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiChohyoInyoKamoku' にある列 'DisplayGyoRenbanOn' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableM_ZaiChohyoInyoKamoku.DisplayGyoRenbanOnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NKamokuCode() As Object
-            Get
-                Return Me(Me.tableM_ZaiChohyoInyoKamoku.KamokuCodeColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableM_ZaiChohyoInyoKamoku.KamokuCodeColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property KamokuCode() As Integer
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableM_ZaiChohyoInyoKamoku.KamokuCodeColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiChohyoInyoKamoku' にある列 'KamokuCode' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableM_ZaiChohyoInyoKamoku.KamokuCodeColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NKamokuCodeChar() As Object
-            Get
-                Return Me(Me.tableM_ZaiChohyoInyoKamoku.KamokuCodeCharColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableM_ZaiChohyoInyoKamoku.KamokuCodeCharColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property KamokuCodeChar() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiChohyoInyoKamoku.KamokuCodeCharColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiChohyoInyoKamoku' にある列 'KamokuCodeChar' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableM_ZaiChohyoInyoKamoku.KamokuCodeCharColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NDisplayGyoRenbanOff() As Object
-            Get
-                Return Me(Me.tableM_ZaiChohyoInyoKamoku.DisplayGyoRenbanOffColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableM_ZaiChohyoInyoKamoku.DisplayGyoRenbanOffColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property DisplayGyoRenbanOff() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiChohyoInyoKamoku.DisplayGyoRenbanOffColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiChohyoInyoKamoku' にある列 'DisplayGyoRenbanOff' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableM_ZaiChohyoInyoKamoku.DisplayGyoRenbanOffColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NColumnOff() As Object
-            Get
-                Return Me(Me.tableM_ZaiChohyoInyoKamoku.ColumnOffColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableM_ZaiChohyoInyoKamoku.ColumnOffColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property ColumnOff() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiChohyoInyoKamoku.ColumnOffColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiChohyoInyoKamoku' にある列 'ColumnOff' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableM_ZaiChohyoInyoKamoku.ColumnOffColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NColumnOn() As Object
-            Get
-                Return Me(Me.tableM_ZaiChohyoInyoKamoku.ColumnOnColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableM_ZaiChohyoInyoKamoku.ColumnOnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property ColumnOn() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiChohyoInyoKamoku.ColumnOnColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiChohyoInyoKamoku' にある列 'ColumnOn' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableM_ZaiChohyoInyoKamoku.ColumnOnColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NChohyoKamokuName() As Object
-            Get
-                Return Me(Me.tableM_ZaiChohyoInyoKamoku.ChohyoKamokuNameColumn.ColumnName)
-            End Get
-            Set
-                Me(Me.tableM_ZaiChohyoInyoKamoku.ChohyoKamokuNameColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property ChohyoKamokuName() As String
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableM_ZaiChohyoInyoKamoku.ChohyoKamokuNameColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'M_ZaiChohyoInyoKamoku' にある列 'ChohyoKamokuName' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableM_ZaiChohyoInyoKamoku.ChohyoKamokuNameColumn.ColumnName) = value
             End Set
         End Property
         
@@ -1305,30 +972,6 @@ Partial Public Class ZaiChohyoInyoKamokuData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsKousinKbnNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiChohyoInyoKamoku.KousinKbnColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetKousinKbnNull()
-            Me(Me.tableM_ZaiChohyoInyoKamoku.KousinKbnColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsShiyoKbnNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiChohyoInyoKamoku.ShiyoKbnColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetShiyoKbnNull()
-            Me(Me.tableM_ZaiChohyoInyoKamoku.ShiyoKbnColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsChohyoNumberNull() As Boolean
             Return Me.IsNull(Me.tableM_ZaiChohyoInyoKamoku.ChohyoNumberColumn.ColumnName)
         End Function
@@ -1361,90 +1004,6 @@ Partial Public Class ZaiChohyoInyoKamokuData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetInyoKamokuNaibuIDNull()
             Me(Me.tableM_ZaiChohyoInyoKamoku.InyoKamokuNaibuIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDisplayGyoRenbanOnNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiChohyoInyoKamoku.DisplayGyoRenbanOnColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDisplayGyoRenbanOnNull()
-            Me(Me.tableM_ZaiChohyoInyoKamoku.DisplayGyoRenbanOnColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsKamokuCodeNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiChohyoInyoKamoku.KamokuCodeColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetKamokuCodeNull()
-            Me(Me.tableM_ZaiChohyoInyoKamoku.KamokuCodeColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsKamokuCodeCharNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiChohyoInyoKamoku.KamokuCodeCharColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetKamokuCodeCharNull()
-            Me(Me.tableM_ZaiChohyoInyoKamoku.KamokuCodeCharColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDisplayGyoRenbanOffNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiChohyoInyoKamoku.DisplayGyoRenbanOffColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDisplayGyoRenbanOffNull()
-            Me(Me.tableM_ZaiChohyoInyoKamoku.DisplayGyoRenbanOffColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsColumnOffNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiChohyoInyoKamoku.ColumnOffColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetColumnOffNull()
-            Me(Me.tableM_ZaiChohyoInyoKamoku.ColumnOffColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsColumnOnNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiChohyoInyoKamoku.ColumnOnColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetColumnOnNull()
-            Me(Me.tableM_ZaiChohyoInyoKamoku.ColumnOnColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsChohyoKamokuNameNull() As Boolean
-            Return Me.IsNull(Me.tableM_ZaiChohyoInyoKamoku.ChohyoKamokuNameColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetChohyoKamokuNameNull()
-            Me(Me.tableM_ZaiChohyoInyoKamoku.ChohyoKamokuNameColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -56,6 +56,50 @@ Public Class M4SpShosaiOutputSetteiJobTests
         Assert.True(minusShown, "the minus-sign option is not shown chosen")
     End Sub
 
+    ''' <summary>
+    ''' 13-61, 決算書's 設定 (frmZaiSpChohyobetsuSettei): the report's tables show as tabs; on 3.損益計算書, 611 typed into the
+    ''' second account cell of the line of 741 支払手数料 and the screen closed (its question about the accounts no line holds
+    ''' answered Yes) stores it: 設定 again shows the line with 611 and 741. The stored account is removed at the end.
+    ''' </summary>
+    <Fact>
+    Public Sub AnAccountPutOnALineShowsAgain()
+        Dim tabs As String = Nothing, shown As String = Nothing, row As Integer = -1
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiSpChohyobetsuSettei" Then Return False
+                                    Dim first As Boolean = tabs Is Nothing
+                                    Dim tabButtons As Button() = f.Controls.Find("mstHyoKbnName", True).Single().Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.OfType(Of Button)()).ToArray()
+                                    tabs = String.Join("|", tabButtons.Select(Function(b) b.Text))
+                                    tabButtons.Single(Function(b) b.Text = "3.損益計算書").PerformClick()
+                                    Application.DoEvents()
+                                    Dim sheet As JalnorexSheetEx = DirectCast(f.Controls.Find("shtChohyoInyoKamoku2", True).Single(), JalnorexSheetEx)
+                                    If first Then
+                                        row = Enumerable.Range(0, sheet.MaxRows).First(Function(r) sheet(4, r).Text = "741")
+                                        BMenuJob.Click(sheet, 5, row)
+                                        sheet.EditState = True
+                                        BMenuJob.GridView(sheet).EditingControl.Text = "611"
+                                        sheet.EditState = False
+                                        BMenuJob.Click(sheet, 6, row)
+                                        BMenuJob.Press(f, 12)
+                                    Else
+                                        shown = sheet(1, row).Text & " " & sheet(4, row).Text & " " & sheet(5, row).Text
+                                        f.Close()
+                                    End If
+                                    Return True
+                                End Function)
+        Try
+            job.Run("mnuSpShosaiOutputSetteiInput", Sub(screen)
+                                                       Dim list As Control = screen.Controls.Find("shtChohyoBetuSetteiInfo", True).Single()
+                                                       BMenuJob.Click(list, 2, 0)
+                                                       BMenuJob.Click(list, 2, 0)
+                                                   End Sub)
+        Finally
+            Db.Exec("DELETE FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 1 AND HyoKbn = 3 AND GyoRenban = 741 AND InyoKamokuNaibuID = 6")
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+        Assert.Equal("1.貸借対照表(資産の部)|2.貸借対照表(負債・純資産の部)|3.損益計算書", tabs)
+        Assert.Equal("仕入高 611 741", shown)
+    End Sub
+
     Private Shared Function Read(ByVal con As SqlConnection) As Object()
         Using cmd As New SqlCommand("SELECT ShosaiSeizogenkaHyodai, ShosaiFugoKbn FROM M_ZaiOutputStyle WHERE JimushoID = @p0 AND NaibuID = @p1", con)
             cmd.Parameters.AddWithValue("@p0", "0001")
