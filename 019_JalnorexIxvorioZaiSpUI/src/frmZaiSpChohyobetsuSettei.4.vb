@@ -613,6 +613,7 @@ Partial Public Class frmZaiSpChohyobetsuSettei
                             ' ShiteiHyojiNameP.
                             If Not selKanjoKamokuTBL.Length = 0 Then
                                 Me.SelectSheet(cellCount, inRowCount).Value = selKanjoKamokuTBL(0).KamokuCode
+                                kamokuList.Rows.Add(Me.hyoKbn, inRowCount, selKanjoKamokuTBL(0).KamokuCode)
                                 ''表示科目名選択行の場合、表示科目名を勘定科目名に設定
                                 If inListCntr.Equals(0) Then
                                     '名称区分「0：科目名」の場合
