@@ -109,7 +109,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Dim buttons As MessageBoxButtons
             Dim icon As MessageBoxIcon
             GetKind(messageID, buttons, icon)
-            Return MessageBox.Show(BuildMessageText(messageID, args), Caption, buttons, icon)
+            Return ShowBox(BuildMessageText(messageID, args), Caption, buttons, icon)
         End Function
 
         ''' <summary>
@@ -179,7 +179,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Dim buttons As MessageBoxButtons
             Dim icon As MessageBoxIcon
             GetKind(messageID, buttons, icon)
-            Return ToResult2(MessageBox.Show(text, Caption, buttons, icon))
+            Return ToResult2(ShowBox(text, Caption, buttons, icon))
         End Function
 
 #End Region
@@ -195,21 +195,21 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                 sb.AppendLine().AppendLine().Append(ex.Message)
                 If writeLog Then Trace.WriteLine(message & Environment.NewLine & ex.ToString())
             End If
-            Return MessageBox.Show(sb.ToString(), Caption, buttons, icon)
+            Return ShowBox(sb.ToString(), Caption, buttons, icon)
         End Function
 
         Public Shared Function ShowErrorMessage(ByVal message As String,
                                                 Optional ByVal buttons As MessageBoxButtons = MessageBoxButtons.OK,
                                                 Optional ByVal icon As MessageBoxIcon = MessageBoxIcon.Error,
                                                 Optional ByVal writeLog As Boolean = True) As DialogResult
-            Return MessageBox.Show(If(message, ""), Caption, buttons, icon)
+            Return ShowBox(If(message, ""), Caption, buttons, icon)
         End Function
 
         Public Shared Function ShowInfomationMessage(ByVal message As String,
                                                      Optional ByVal buttons As MessageBoxButtons = MessageBoxButtons.OK,
                                                      Optional ByVal icon As MessageBoxIcon = MessageBoxIcon.Information,
                                                      Optional ByVal writeLog As Boolean = False) As DialogResult
-            Return MessageBox.Show(If(message, ""), Caption, buttons, icon)
+            Return ShowBox(If(message, ""), Caption, buttons, icon)
         End Function
 
         Public Shared Function ShowWarningMessage(ByVal message As String, ByVal ex As Exception,
@@ -223,14 +223,14 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                                                   Optional ByVal buttons As MessageBoxButtons = MessageBoxButtons.OK,
                                                   Optional ByVal icon As MessageBoxIcon = MessageBoxIcon.Warning,
                                                   Optional ByVal writeLog As Boolean = False) As DialogResult
-            Return MessageBox.Show(If(message, ""), Caption, buttons, icon)
+            Return ShowBox(If(message, ""), Caption, buttons, icon)
         End Function
 
         Public Shared Function ShowConfirmMessage(ByVal message As String,
                                                   Optional ByVal buttons As MessageBoxButtons = MessageBoxButtons.YesNo,
                                                   Optional ByVal icon As MessageBoxIcon = MessageBoxIcon.Question,
                                                   Optional ByVal writeLog As Boolean = False) As DialogResult
-            Return MessageBox.Show(If(message, ""), Caption, buttons, icon)
+            Return ShowBox(If(message, ""), Caption, buttons, icon)
         End Function
 
         Public Shared Function ShowConfirmMessage2(ByVal userContext As UserContextData, ByVal message As String,
@@ -243,7 +243,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Dim def As MessageBoxDefaultButton = MessageBoxDefaultButton.Button1
             If initFocus = MessageButtonInitFocus.No AndAlso (buttons = MessageBoxButtons.YesNo OrElse buttons = MessageBoxButtons.YesNoCancel) Then def = MessageBoxDefaultButton.Button2
             If initFocus = MessageButtonInitFocus.Cancel AndAlso buttons = MessageBoxButtons.YesNoCancel Then def = MessageBoxDefaultButton.Button3
-            Return ToResult2(MessageBox.Show(If(message, ""), Caption, buttons, icon, def))
+            Return ToResult2(ShowBox(If(message, ""), Caption, buttons, icon, def))
         End Function
 
         Public Shared Function ShowWarningMessage2(ByVal userContext As UserContextData, ByVal message As String,
@@ -304,6 +304,26 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Public Shared Function GetValue(ByVal combo As JalnorexComboEditor) As Object
             Dim item As GrapeCity.Win.Input.ComboItem = TryCast(combo.SelectedItem, GrapeCity.Win.Input.ComboItem)
             Return If(item IsNot Nothing, item.Value, combo.Value)
+        End Function
+
+        ''' <summary>
+        ''' MessageBox.Show; when the box has closed and no control has the focus (Mono gives it back to none), the active
+        ''' control of the screen (the form with the focus, else the last one shown) gets it again, as on Windows, so the
+        ''' screen's keys (F9 ...) reach the screen again.
+        ''' </summary>
+        Private Shared Function ShowBox(ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon,
+                                        Optional ByVal def As MessageBoxDefaultButton = MessageBoxDefaultButton.Button1) As DialogResult
+            Dim forms As Form() = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso Not f.IsDisposed).ToArray()
+            Dim focused As Control = If(forms.FirstOrDefault(Function(f) f.ContainsFocus), forms.LastOrDefault())
+            While TypeOf focused Is ContainerControl AndAlso DirectCast(focused, ContainerControl).ActiveControl IsNot Nothing
+                focused = DirectCast(focused, ContainerControl).ActiveControl
+            End While
+            Try
+                Return MessageBox.Show(text, caption, buttons, icon, def)
+            Finally
+                If focused IsNot Nothing AndAlso Not focused.IsDisposed AndAlso focused.CanFocus AndAlso
+                   Not Application.OpenForms.Cast(Of Form)().Any(Function(f) f.ContainsFocus) Then focused.Focus()
+            End Try
         End Function
 
         Private Shared Function ToResult2(ByVal r As DialogResult) As MessageDialogResult2

@@ -377,6 +377,34 @@ Public Class U2AcrossScreensTests
         Assert.Equal({1, 2}, shownAfter.ToArray())
     End Sub
 
+    ''' <summary>
+    ''' 04-51 補助集計表: Excel clicked once, then F9 pressed on the keyboard twice: the message box of the first press gives the
+    ''' focus back to the control that had it, so the second press reaches the screen and its answer is shown again.
+    ''' </summary>
+    <Fact>
+    Public Sub F9ReachesTheScreenAgainAfterItsMessageBox()
+        Dim job As New BMenuJob(Function(f) False)
+        Dim shownAfter As New List(Of Integer)()
+        job.Run("mnuHjShukeiOutput", Sub(screen)
+                                         TypeInto(screen.Controls.Find("uclOutputMonth", True).Single().Controls.Find("txtTsukiAppoint", True).Single(), "4")
+                                         Dim at As New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)
+                                         Dim excel As Control = screen.Controls.Find("optExcel", True).Single()
+                                         GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(excel, {at})
+                                         GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(excel, {at})
+                                         For i As Integer = 1 To 2
+                                             ' F9 from the keyboard goes to the control that has the focus
+                                             Dim focused As Control = Descendants(screen).FirstOrDefault(Function(c) c.Focused)
+                                             If focused IsNot Nothing Then
+                                                 GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(focused, {Message.Create(focused.Handle, &H100, New IntPtr(Keys.F9), IntPtr.Zero)})
+                                             End If
+                                             Application.DoEvents()
+                                             shownAfter.Add(job.Messages.Count)
+                                         Next
+                                     End Sub)
+        Assert.Empty(job.Errors)
+        Assert.Equal({1, 2}, shownAfter.ToArray())
+    End Sub
+
     Private Shared Function Descendants(parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
     End Function
