@@ -306,20 +306,25 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Return If(item IsNot Nothing, item.Value, combo.Value)
         End Function
 
-        ''' <summary>
-        ''' MessageBox.Show; when the box has closed and no control has the focus (Mono gives it back to none), the active
-        ''' control of the screen (the form with the focus, else the last one shown) gets it again, as on Windows, so the
-        ''' screen's keys (F9 ...) reach the screen again.
-        ''' </summary>
+        ''' <summary>MessageBox.Show, giving the focus back afterwards (ReturningFocus)</summary>
         Private Shared Function ShowBox(ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon,
                                         Optional ByVal def As MessageBoxDefaultButton = MessageBoxDefaultButton.Button1) As DialogResult
+            Return ReturningFocus(Function() MessageBox.Show(text, caption, buttons, icon, def))
+        End Function
+
+        ''' <summary>
+        ''' Shows a modal window (show); when it has closed and no control has the focus (Mono gives it back to none), the
+        ''' active control of the screen (the form with the focus, else the last one shown) gets it again, as on Windows, so
+        ''' the screen's keys (F9, F12 ...) reach the screen again.
+        ''' </summary>
+        Public Shared Function ReturningFocus(ByVal show As Func(Of DialogResult)) As DialogResult
             Dim forms As Form() = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso Not f.IsDisposed).ToArray()
             Dim focused As Control = If(forms.FirstOrDefault(Function(f) f.ContainsFocus), forms.LastOrDefault())
             While TypeOf focused Is ContainerControl AndAlso DirectCast(focused, ContainerControl).ActiveControl IsNot Nothing
                 focused = DirectCast(focused, ContainerControl).ActiveControl
             End While
             Try
-                Return MessageBox.Show(text, caption, buttons, icon, def)
+                Return show()
             Finally
                 If focused IsNot Nothing AndAlso Not focused.IsDisposed AndAlso focused.CanFocus AndAlso
                    Not Application.OpenForms.Cast(Of Form)().Any(Function(f) f.ContainsFocus) Then focused.Focus()

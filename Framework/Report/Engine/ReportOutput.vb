@@ -211,7 +211,7 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
                 Dim close As New Button() With {.Name = "btnClose", .Text = "閉じる", .Dock = DockStyle.Bottom, .DialogResult = DialogResult.Cancel}
                 frm.Controls.Add(close)
                 frm.CancelButton = close
-                frm.ShowDialog()
+                Framework.UI.UIUtil.ReturningFocus(AddressOf frm.ShowDialog)
             End Using
         End Sub
 

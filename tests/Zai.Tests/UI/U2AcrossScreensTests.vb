@@ -291,10 +291,14 @@ Public Class U2AcrossScreensTests
         Assert.True(missing.Count = 0, String.Join(Environment.NewLine, missing))
     End Sub
 
-    ''' <summary>02-35 check list previewed for a month with a voucher: the preview window closes by its own button.</summary>
+    ''' <summary>
+    ''' 02-35 check list previewed for a month with a voucher: the preview window closes by its own button, and F12 from the
+    ''' keyboard then reaches the screen again and closes it.
+    ''' </summary>
     <Fact>
     Public Sub ThePreviewClosesByItsButton()
         Dim preview As Form = Nothing
+        Dim closed As Boolean
         Dim job As New BMenuJob(Function(f)
                                     Dim close As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "閉じる")
                                     If close Is Nothing Then Return False
@@ -314,6 +318,8 @@ Public Class U2AcrossScreensTests
                                                         TypeInto(screen.Controls.Find(name, True).Single().Controls.Find("txtTsukiAppoint", True).Single(), "5")
                                                     Next
                                                     BMenuJob.Press(screen, 9)
+                                                    KeyToFocused(screen, Keys.F12)
+                                                    closed = screen.IsDisposed OrElse Not screen.Visible
                                                 End Sub)
             Finally
                 Using cmd As New SqlCommand("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99171", con)
@@ -323,6 +329,7 @@ Public Class U2AcrossScreensTests
         End Using
         Assert.True(preview IsNot Nothing, String.Join(" | ", job.Messages.Concat(job.Errors)))
         Assert.True(preview.IsDisposed)
+        Assert.True(closed, "F12 did not reach the screen after the preview")
     End Sub
 
     ''' <summary>
@@ -365,11 +372,7 @@ Public Class U2AcrossScreensTests
                                              GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(excel, {at})
                                              GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(excel, {at})
                                              Application.DoEvents()
-                                             Dim focused As Control = Descendants(screen).FirstOrDefault(Function(c) c.Focused)
-                                             If focused IsNot Nothing Then
-                                                 GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(focused, {Message.Create(focused.Handle, &H100, New IntPtr(Keys.F9), IntPtr.Zero)})
-                                             End If
-                                             Application.DoEvents()
+                                             KeyToFocused(screen, Keys.F9)
                                              shownAfter.Add(job.Messages.Count)
                                          Next
                                      End Sub)
@@ -393,16 +396,21 @@ Public Class U2AcrossScreensTests
                                          GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(excel, {at})
                                          For i As Integer = 1 To 2
                                              ' F9 from the keyboard goes to the control that has the focus
-                                             Dim focused As Control = Descendants(screen).FirstOrDefault(Function(c) c.Focused)
-                                             If focused IsNot Nothing Then
-                                                 GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(focused, {Message.Create(focused.Handle, &H100, New IntPtr(Keys.F9), IntPtr.Zero)})
-                                             End If
-                                             Application.DoEvents()
+                                             KeyToFocused(screen, Keys.F9)
                                              shownAfter.Add(job.Messages.Count)
                                          Next
                                      End Sub)
         Assert.Empty(job.Errors)
         Assert.Equal({1, 2}, shownAfter.ToArray())
+    End Sub
+
+    ''' <summary>A key from the keyboard: it goes to the control that has the focus (to none when none has it).</summary>
+    Private Shared Sub KeyToFocused(screen As Form, key As Keys)
+        Dim focused As Control = Descendants(screen).FirstOrDefault(Function(c) c.Focused)
+        If focused IsNot Nothing Then
+            GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(focused, {Message.Create(focused.Handle, &H100, New IntPtr(key), IntPtr.Zero)})
+        End If
+        Application.DoEvents()
     End Sub
 
     Private Shared Function Descendants(parent As Control) As IEnumerable(Of Control)
