@@ -486,6 +486,11 @@ INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, 
 -- trade receivables as the trend and business-condition workbooks list them (032 ZaiKsTaishakuSonekiSuiihyoOutputCreateLogic, ZaiKsKeieiJotaiBunsekiOutputCreateLogic read "RangeEigyoSaiken")
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeEigyoSaiken', N'13', N'0', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeSuitochoRyudoFusai', N'21', N'0', N'zai01', N'2026-04-01');
+-- the quick assets of 06-41's business survey 経営内容調べ (026 ZaiKbKeieiNaiyoShirabeOutputCreateLogic.9.vb reads the first
+-- balance of "RangeTozashisan" for the balance-sheet lines): cash, deposits and trade receivables
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES
+       (N'0001', 1, N'RangeTozashisan', N'11', N'0', N'zai01', N'2026-04-01'), (N'0001', 1, N'RangeTozashisan', N'12', N'0', N'zai01', N'2026-04-01'),
+       (N'0001', 1, N'RangeTozashisan', N'13', N'0', N'zai01', N'2026-04-01');
 
 -- the consumption-tax system accounts (仮払消費税 / 仮受消費税) the daily sheet, the ledgers and the journal entry find by
 -- their element ids (KaribaraiShohizei / KariukeShohizei; 084 ZaiSwNikkeiHyoBusinessLogic reads row 0 of each); numeric

@@ -133,6 +133,31 @@ Public Class J06KbJobTests
     End Sub
 
     ''' <summary>
+    ''' 06-41 with its business survey 経営内容調べ ticked on 出力様式 (F6, the list's check box, 閉じる): April typed, PDF
+    ''' chosen, F9 prints the survey after the cover. The output style is put back after.
+    ''' </summary>
+    <Fact>
+    Public Sub BusinessSurveyTickedOnTheStyleIsPrinted()
+        Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
+        Try
+            result = J02GtOutputJobTests.Print("mnuKbKeieiBunsekiOutput", "ZaiKbKeieiBunsekiOutputEdit", "uclFromOutputMonth uclToOutputMonth",
+                                               Sub(screen) BMenuJob.Press(screen, 6),
+                                               Function(f)
+                                                   If f.Name <> "frmZaiFw2PrintStyleInput" Then Return False
+                                                   BMenuJob.Click(f.Controls.Find("shtKeieiBunsekiOutputList", True).Single(), 1, 2)
+                                                   BMenuJob.Press(f, 12)
+                                                   Return True
+                                               End Function)
+        Finally
+            PMsPage01JobTests.Exec("UPDATE M_ZaiOutputStyle SET KbKeieiShirabeOutputKbn = NULL WHERE JimushoID = '0001' AND NaibuID = 1")
+        End Try
+        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
+        Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
+        Assert.Contains("Form ZaiKbKeieiNaiyoShirabe", result.Text)
+        Assert.Matches("TaiKingaku\(1\):\s+110", result.Text)
+    End Sub
+
+    ''' <summary>
     ''' 06-45 ローカルベンチマーク: the list offers its report, so F9 asks no report of the user but where to save the book
     ''' (a path typed into the save dialog); its workbook template stands in no part (README), and the screen says the Excel
     ''' output failed for want of it instead of writing a book.
