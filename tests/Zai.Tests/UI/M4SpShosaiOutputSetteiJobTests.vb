@@ -38,13 +38,7 @@ Public Class M4SpShosaiOutputSetteiJobTests
                                                        End Sub)
                 errors.AddRange(job.Errors)
             Finally
-                Using cmd As New SqlCommand("UPDATE M_ZaiOutputStyle SET ShosaiSeizogenkaHyodai = @p2, ShosaiFugoKbn = @p3 WHERE JimushoID = @p0 AND NaibuID = @p1", con)
-                    cmd.Parameters.AddWithValue("@p0", "0001")
-                    cmd.Parameters.AddWithValue("@p1", 1)
-                    cmd.Parameters.AddWithValue("@p2", before(0))
-                    cmd.Parameters.AddWithValue("@p3", before(1))
-                    cmd.ExecuteNonQuery()
-                End Using
+                Restore(con, before)
             End Try
             Assert.NotEqual("M4製造原価報告書", before(0).ToString())
             Assert.NotEqual("0", before(1).ToString())
@@ -86,6 +80,11 @@ Public Class M4SpShosaiOutputSetteiJobTests
                                     End If
                                     Return True
                                 End Function)
+        Dim before As Object() = Nothing
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            before = Read(con)
+        End Using
         Try
             job.Run("mnuSpShosaiOutputSetteiInput", Sub(screen)
                                                        Dim list As Control = screen.Controls.Find("shtChohyoBetuSetteiInfo", True).Single()
@@ -94,10 +93,25 @@ Public Class M4SpShosaiOutputSetteiJobTests
                                                    End Sub)
         Finally
             Db.Exec("DELETE FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 1 AND HyoKbn = 3 AND GyoRenban = 741 AND InyoKamokuNaibuID = 6")
+            ' Leaving the screen stores its output style (the minus-sign choice other reports read): put back as it was.
+            Using con As SqlConnection = Connection.Create("Pap05DB")
+                con.Open()
+                Restore(con, before)
+            End Using
         End Try
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
         Assert.Equal("1.貸借対照表(資産の部)|2.貸借対照表(負債・純資産の部)|3.損益計算書", tabs)
         Assert.Equal("仕入高 611 741", shown)
+    End Sub
+
+    Private Shared Sub Restore(ByVal con As SqlConnection, ByVal before As Object())
+        Using cmd As New SqlCommand("UPDATE M_ZaiOutputStyle SET ShosaiSeizogenkaHyodai = @p2, ShosaiFugoKbn = @p3 WHERE JimushoID = @p0 AND NaibuID = @p1", con)
+            cmd.Parameters.AddWithValue("@p0", "0001")
+            cmd.Parameters.AddWithValue("@p1", 1)
+            cmd.Parameters.AddWithValue("@p2", before(0))
+            cmd.Parameters.AddWithValue("@p3", before(1))
+            cmd.ExecuteNonQuery()
+        End Using
     End Sub
 
     Private Shared Function Read(ByVal con As SqlConnection) As Object()
