@@ -97,7 +97,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
     ''' <summary>
     ''' 和暦の日付入力欄。元号・年・月・日の欄(cmbEra/cmbYear/cmbMonth/cmbDay)と、各欄の一覧を開くボタン
-    ''' (btnEra/btnYear/btnMonth/btnDay、幅 0 で置き、一覧は各欄の矢印が開きます)を持ちます。Value は入力された日付(未入力・誤りは Nothing)、
+    ''' (btnEra/btnYear/btnMonth/btnDay)を持ちます。Value は入力された日付(未入力・誤りは Nothing)、
     ''' DBValue は同じく DBNull です。Enter/Tab/→ で次の欄へ、最後の欄からは KeyExit を発生させて次のコントロールへ移ります。
     ''' 年だけ入力して元号が空のときは DefaultEra の元号を補います。ErrorCheck で入力を検査します。
     ''' </summary>
@@ -162,6 +162,9 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Next
             For i As Integer = 0 To DateUtil.JapaneseEraInfoCollectionCount - 1
                 cmbEra.Items.Add(DateUtil.JapaneseEraInfoCollectionInfo(i).Name)
+            Next
+            For i As Integer = 3 To 0 Step -1
+                parts(i).SendToBack()
             Next
             For i As Integer = 1 To 12
                 cmbMonth.Items.Add(i.ToString())
@@ -487,7 +490,9 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             MyBase.OnLayout(e)
             If m_Labels Is Nothing Then Return
             Dim h As Integer = Me.ClientSize.Height
-            Dim btnW As Integer = 0 ' each part's own arrow opens its list; the separate buttons took the parts' room
+            Dim btnW As Integer = 12
+            ' each part's own drop-down arrow (a scroll bar wide, within its borders) lies under its button and label, in front of it
+            Dim arrowW As Integer = SystemInformation.VerticalScrollBarWidth + 2 * SystemInformation.Border3DSize.Width
             Dim labelW As Integer = 16
             Dim rest As Integer = Math.Max(40, Me.ClientSize.Width - 4 * btnW - 3 * labelW)
             Dim widths As Integer() = {rest * 4 \ 13, rest * 3 \ 13, rest * 3 \ 13, rest - rest * 4 \ 13 - 2 * (rest * 3 \ 13)}
@@ -495,7 +500,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Dim buttons As Button() = {btnEra, btnYear, btnMonth, btnDay}
             Dim x As Integer = 0
             For i As Integer = 0 To 3
-                ps(i).SetBounds(x, 0, widths(i), h)
+                ps(i).SetBounds(x, 0, widths(i) + arrowW, h)
                 x += widths(i)
                 buttons(i).SetBounds(x, 0, btnW, Math.Max(ps(i).Height, h))
                 x += btnW

@@ -26,6 +26,24 @@ Namespace BusinessLogic
             Assert.Contains("テスト会計事務所", text)
         End Sub
 
+        ''' <summary>The date box's era and day show in full: the part of each box before its ▼ button holds its text, clear of the box's own drop-down arrow.</summary>
+        <Fact>
+        Public Sub DateBoxShowsTheTypedEraAndDay()
+            Dim job As New BMenuJob(Function(f) False)
+            Dim shown As New List(Of String)()
+            job.Run("mnuKsChushoKaikeiOutput", Sub(screen)
+                                                   Dim d As JalnorexDateTimeEditor2 = DirectCast(screen.Controls.Find("txtTeishutsuDate", True).Single(), JalnorexDateTimeEditor2)
+                                                   d.cmbEra.Text = "令和" : d.cmbDay.Text = "20"
+                                                   Dim arrow As Integer = SystemInformation.VerticalScrollBarWidth + 2 * SystemInformation.Border3DSize.Width
+                                                   For Each p As Tuple(Of ComboBox, Button) In {Tuple.Create(Of ComboBox, Button)(d.cmbEra, d.btnEra), Tuple.Create(Of ComboBox, Button)(d.cmbDay, d.btnDay)}
+                                                       Dim room As Integer = Math.Min(p.Item2.Left, p.Item1.Right - arrow) - p.Item1.Left
+                                                       If TextRenderer.MeasureText(p.Item1.Text, p.Item1.Font, System.Drawing.Size.Empty, TextFormatFlags.NoPadding).Width <= room + 2 Then shown.Add(p.Item1.Text) ' its edit runs on to the button's edge
+                                                   Next
+                                               End Sub)
+            Assert.Empty(job.Errors)
+            Assert.Equal({"令和", "20"}, shown)
+        End Sub
+
     End Class
 
 End Namespace
