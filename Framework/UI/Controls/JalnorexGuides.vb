@@ -420,8 +420,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             If anchor Is Nothing OrElse Not anchor.IsHandleCreated Then Return
             Dim p As Point = anchor.PointToScreen(New Point(0, anchor.Height))
             Dim area As Rectangle = Screen.FromControl(anchor).WorkingArea
-            ' TopLeft: the guide's bottom-left at the target's top-left (it opens above the target, kept on the screen)
-            If Guide.GuidePosition = JalnorexGuide2.GuidePos.TopLeft Then p.Y = Math.Max(area.Top, anchor.PointToScreen(Point.Empty).Y - Me.Height)
+            ' TopLeft: the guide's bottom-left at the target's top-left (it opens above the target where there is room, else below it)
+            If Guide.GuidePosition = JalnorexGuide2.GuidePos.TopLeft AndAlso anchor.PointToScreen(Point.Empty).Y - Me.Height >= area.Top Then p.Y = anchor.PointToScreen(Point.Empty).Y - Me.Height
             If p.Y + Me.Height > area.Bottom Then p.Y = Math.Max(area.Top, anchor.PointToScreen(Point.Empty).Y - Me.Height)
             If p.X + Me.Width > area.Right Then p.X = Math.Max(area.Left, area.Right - Me.Width)
             Me.StartPosition = FormStartPosition.Manual

@@ -67,6 +67,21 @@ Public Class U2AcrossScreensTests
         Assert.Empty(covered)
     End Sub
 
+    ''' <summary>13-53 journal extraction near the top of the screen: the month popup finds no room above the box, so it opens below and leaves the box uncovered.</summary>
+    <Fact>
+    Public Sub ThePopupLeavesItsMonthBoxUncovered()
+        Dim covered As New List(Of Boolean)()
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuSpShiwakeDataChushutsu", Sub(screen)
+                                                 Dim box As Control = screen.Controls.Find("uclToMonth", True).Single().Controls.Find("txtTsukiAppoint", True).Single()
+                                                 screen.Top -= box.RectangleToScreen(box.ClientRectangle).Top - System.Windows.Forms.Screen.FromControl(box).WorkingArea.Top - 30
+                                                 box.Focus()
+                                                 Application.DoEvents()
+                                                 covered.AddRange(Application.OpenForms.OfType(Of JalnorexGuideForm2)().Where(Function(p) p.Visible).Select(Function(p) p.Bounds.IntersectsWith(box.RectangleToScreen(box.ClientRectangle))))
+                                             End Sub)
+        Assert.Equal({False}, covered.ToArray())
+    End Sub
+
     ''' <summary>
     ''' The function-key bar fits its form: on the menu and on a screen the menu opens (02-37 daily total, scaled to its
     ''' font as the menu is), every key lies inside the bar and the bar inside the form's client area.
