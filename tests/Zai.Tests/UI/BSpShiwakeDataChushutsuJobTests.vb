@@ -43,4 +43,21 @@ Public Class BSpShiwakeDataChushutsuJobTests
         End Try
     End Sub
 
+    ''' <summary>F7 (抽出パターン登録) opens the item settings, whose two lists head their one column 選択項目 and 抽出項目.</summary>
+    <Fact>
+    Public Sub PatternSettingsHeadTheirLists()
+        Dim heads As New List(Of String)()
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuSpShiwakeDataChushutsu", Sub(screen)
+                                                 BMenuJob.Press(screen, 7)
+                                                 Dim settings As Form = Application.OpenForms.Cast(Of Form)().Single(Function(f) f.Name = "frmZaiSpChushutsuKomokuSettei")
+                                                 For Each name As String In {"shtSelectKomoku", "shtExportKomoku"}
+                                                     Dim view As DataGridView = settings.Controls.Find(name, True).Single().Controls.OfType(Of DataGridView)().Single()
+                                                     heads.AddRange(view.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible AndAlso c.Width > 2).Select(Function(c) c.HeaderText))
+                                                 Next
+                                             End Sub)
+        Assert.Empty(job.Errors)
+        Assert.Equal({"選択項目", "抽出項目"}, heads)
+    End Sub
+
 End Class
