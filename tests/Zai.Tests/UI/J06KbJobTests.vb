@@ -118,11 +118,12 @@ Public Class J06KbJobTests
 
     ''' <summary>
     ''' 06-41 経営分析資料 (its cover, named in the output style, then its survey 営業内容調べ with April's sales, 110 thousand,
-    ''' in its first line) and 06-42 決算書項目内容: April typed, PDF chosen, F9 prints the reports the list offers.
+    ''' in its first line) and 06-42 決算書項目内容 (the voucher's 110,000 under the total accounts 流動資産 and 経常損益, which
+    ''' 普通預金 and 売上高 total into): April typed, PDF chosen, F9 prints the reports the list offers.
     ''' </summary>
     <Theory>
     <InlineData("mnuKbKeieiBunsekiOutput", "ZaiKbKeieiBunsekiOutputEdit", "uclFromOutputMonth uclToOutputMonth", "Title: 経営分析資料|Form ZaiKbEigyoNaiyoShirabeOutputEdit|Kingaku(1):                 110")>
-    <InlineData("mnuKbKessanKomokuOutput", "ZaiKbKessanKomokuOutputEdit", "uclOutputMonth", "KomonsakiName: サンプル商事株式会社")>
+    <InlineData("mnuKbKessanKomokuOutput", "ZaiKbKessanKomokuOutputEdit", "uclOutputMonth", "KomonsakiName: サンプル商事株式会社|TaiKingaku(1):             110,000|SonKingaku(6):             110,000")>
     Public Sub AnalysisReportIsListedAndPrinted(menuID As String, reportClass As String, months As String, printed As String)
         Dim result = J02GtOutputJobTests.Print(menuID, reportClass, months)
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
