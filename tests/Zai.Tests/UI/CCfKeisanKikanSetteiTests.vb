@@ -5,30 +5,31 @@ Imports Jalnorex.Ixvorio.Zai.Fw.DataAccess
 
 ''' <summary>
 ''' The cash-flow calculation period (048 frmZaiCfKeisanKikanSettei, menu mnuCfKeisanKikanSettei): for a client
-''' using cash flow with no period yet, the half year chosen and F10, its questions answered Yes, takes the
-''' financial data of the period's months and saves the period (kind "2", the period's first month to its sixth)
-''' in the basic information (its question naming the new period in words), after which the menu offers the other
-''' cash-flow jobs. The test starts from
-''' cash-flow accounts made from the client's account system (CFKamokuTaikeiID = KamokuTaikeiID, so F10 does
-''' not rebuild them), and puts the basic information back and removes the cash-flow data F10 wrote at the end.
+''' using cash flow with no period yet (as seeded), the screen opens on the full year (4 to 13) and F10 makes the
+''' cash-flow accounts and saves the period (kind "1", the fiscal year); opened again, the half year chosen and F10,
+''' its question naming the new period in words and answered Yes, saves kind "2" (the period's first month to its
+''' sixth), after which the menu offers the other cash-flow jobs. The test puts the basic information back and
+''' removes the cash-flow data F10 wrote at the end.
 ''' </summary>
 <Collection("Database")>
 Public Class CCfKeisanKikanSetteiTests
 
-    Private Shared ReadOnly Kept As String() = {"CFKamokuTaikeiID", "KeisanKikankbn", "ShihankiKbn", "KeisanKikanFrom", "KeisanKikanTo", "KessanTsukiShiteiKbn"}
+    Private Shared ReadOnly Kept As String() = {"CFKamokuTaikeiID", "JikkouKbn", "KeisanKikankbn", "ShihankiKbn", "KeisanKikanFrom", "KeisanKikanTo", "KessanTsukiShiteiKbn"}
 
     <Fact>
-    Public Sub F10SavesTheChosenHalfYear()
+    Public Sub F10SavesTheFullYearThenTheChosenHalfYear()
         Dim context = Program.CreateMenu().UserContext
         Dim info = DirectCast(New ZaiBasicInfoDac().SelectInfo(context.JimushoID, context.Komonsaki.NaibuID), ZaiBasicInfoData)
         Dim before As Object() = Kept.Select(Function(c) info.M_ZaiBasicInfo(0)(c)).ToArray()
-        info.M_ZaiBasicInfo(0)("CFKamokuTaikeiID") = info.M_ZaiBasicInfo(0)("KamokuTaikeiID")
-        Call New ZaiBasicInfoDac().UpdateInfo(info)
         Try
+            Dim first As New BMenuJob(Function(f) False)
             Dim job As New BMenuJob(Function(f) False)
             Dim offered As New BMenuJob(Function(f) False)
+            Dim fullYear As ZaiBasicInfoData.M_ZaiBasicInfoRow = Nothing
             Dim saved As ZaiBasicInfoData.M_ZaiBasicInfoRow = Nothing
             CCfCashFlowOn.Run(Nothing, Sub()
+                                           first.Run("mnuCfKeisanKikanSettei", Sub(frm) BMenuJob.Press(frm, 10))
+                                           fullYear = New ZaiCfKeisanKikanSetteiLogicGW().GetKeisanKiKan(context).M_ZaiBasicInfo(0)
                                            job.Run("mnuCfKeisanKikanSettei", Sub(frm)
                                                                                  DirectCast(frm.Controls.Find("optKeisanKikankbn1", True)(0), RadioButton).Checked = True
                                                                                  BMenuJob.Press(frm, 10)
@@ -38,6 +39,10 @@ Public Class CCfKeisanKikanSetteiTests
                                            offered.Run("mnuCfKamokuInput", Sub(frm)
                                                                            End Sub)
                                        End Sub)
+            Assert.True(first.Errors.Count = 0, String.Join(Environment.NewLine, first.Errors) & String.Join(" | ", first.Messages))
+            Assert.Equal("1", fullYear.KeisanKikankbn)
+            Assert.Equal(context.Komonsaki.FromJigyoNendo, fullYear.KeisanKikanFrom)
+            Assert.Equal(context.Komonsaki.ToJigyoNendo, fullYear.KeisanKikanTo)
             Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
             Assert.True(offered.Errors.Count = 0, String.Join(Environment.NewLine, offered.Errors))
 

@@ -12,7 +12,7 @@ Imports Jalnorex.Ixvorio.Zai.Fw.DataAccess
 <Collection("Database")>
 Public Class CCfPeriodReportsTests
 
-    Private Shared ReadOnly Kept As String() = {"CFKamokuTaikeiID", "KeisanKikankbn", "ShihankiKbn", "KeisanKikanFrom", "KeisanKikanTo", "KessanTsukiShiteiKbn"}
+    Private Shared ReadOnly Kept As String() = {"CFKamokuTaikeiID", "JikkouKbn", "KeisanKikankbn", "ShihankiKbn", "KeisanKikanFrom", "KeisanKikanTo", "KessanTsukiShiteiKbn"}
 
     ''' <summary>Takes in the voucher through 08-31, prints the list by its menu button, and returns the report's text.</summary>
     Private Shared Function PrintAfterPeriod(menuID As String, edit As String) As String

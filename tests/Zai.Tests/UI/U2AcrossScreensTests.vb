@@ -327,16 +327,12 @@ Public Class U2AcrossScreensTests
 
     ''' <summary>
     ''' 08-31 calculation period, set once before (a period kind saved): F10 asks whether to change the period, its words
-    ''' from the message master with the dates and period names in place (the account-system question before it answered
+    ''' from the message master with the dates and period names in place (an account-system question before it answered
     ''' Yes, this one No: nothing is saved).
     ''' </summary>
     <Fact>
     Public Sub AMessageShowsItsParameterValues()
-        Dim boxes As Integer = 0
-        Dim job As New BMenuJob(Function(f)
-                                    boxes += 1
-                                    Return If(boxes = 1, BMenuJob.Yes(f), BMenuJob.No(f))
-                                End Function)
+        Dim job As New BMenuJob(Function(f) If(f.Controls.Cast(Of Control)().Any(Function(c) c.Text.Contains("計算期間を")), BMenuJob.No(f), BMenuJob.Yes(f)))
         CCfCashFlowOn.Run("1", Sub() job.Run("mnuCfKeisanKikanSettei", Sub(screen)
                                                                           DirectCast(screen.Controls.Find("optKeisanKikankbn1", True)(0), RadioButton).Checked = True
                                                                           BMenuJob.Press(screen, 10)
