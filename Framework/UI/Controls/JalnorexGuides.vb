@@ -423,6 +423,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             ' TopLeft: the guide's bottom-left at the target's top-left (it opens above the target, kept on the screen)
             If Guide.GuidePosition = JalnorexGuide2.GuidePos.TopLeft Then p.Y = Math.Max(area.Top, anchor.PointToScreen(Point.Empty).Y - Me.Height)
             If p.Y + Me.Height > area.Bottom Then p.Y = Math.Max(area.Top, anchor.PointToScreen(Point.Empty).Y - Me.Height)
+            ' BottomRight: the guide's left at the target's right edge (it opens beside the target, not over it)
+            If Guide.GuidePosition = JalnorexGuide2.GuidePos.BottomRight Then p.X += anchor.Width
             If p.X + Me.Width > area.Right Then p.X = Math.Max(area.Left, area.Right - Me.Width)
             Me.StartPosition = FormStartPosition.Manual
             Me.Location = p

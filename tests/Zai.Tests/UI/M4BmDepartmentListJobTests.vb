@@ -94,6 +94,50 @@ Public Class M4BmDepartmentListJobTests
         Assert.Equal("M43 M4入力部門", shownAgain)
     End Sub
 
+    ''' <summary>
+    ''' 05-32 配賦先 from its menu button: the 設定 button of a typed common-cost department opens the allocation-target
+    ''' dialog, whose department guide opens beside its target list (its Designer's GuidePosition BottomRight), not
+    ''' over the rows the user types into.
+    ''' </summary>
+    <Fact>
+    Public Sub SettingDialogsGuideOpensBesideTheTargetList()
+        Dim covers As Object = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    Dim targets As Control() = f.Controls.Find("dgdBumonHaifuShukei", True)
+                                    If targets.Length = 0 Then Return False
+                                    Dim guide = Application.OpenForms.OfType(Of JalnorexGuideForm2)().FirstOrDefault(Function(g) g.Visible)
+                                    If guide IsNot Nothing Then covers = guide.Bounds.IntersectsWith(targets(0).RectangleToScreen(targets(0).ClientRectangle))
+                                    Return False
+                                End Function)
+        Dim departments As Object()() = New Object()() {New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}}
+        Dim bumonKanri As Object() = ClientSettings.Switch(departments)
+        Try
+            job.Run("mnuBmHaifusakiInput", Sub(screen)
+                                               Dim sheet = DirectCast(screen.Controls.Find("dgdBumonInfo", True).Single(), JalnorexMultiRowSheetEx)
+                                               Dim view As DataGridView = sheet.Controls.OfType(Of DataGridView)().Single()
+                                               For Each typed In {New With {.Column = 0, .Text = "M44"}, New With {.Column = 1, .Text = "M4共通"}}
+                                                   sheet.ActivePosition = New GrapeCity.Win.ElTabelle.MPosition(0, typed.Column, 0)
+                                                   sheet.EditState = True
+                                                   view.EditingControl.Text = typed.Text
+                                                   sheet.EditState = False
+                                                   Application.DoEvents()
+                                               Next
+                                               ' A click on the row's 設定 button cell
+                                               Dim button As Drawing.Rectangle = sheet.PositionToRectangle(New GrapeCity.Win.ElTabelle.MPosition(0, 3, 0))
+                                               Dim hit = view.HitTest(button.X + 2, button.Y + 2)
+                                               GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view, {New DataGridViewCellEventArgs(hit.ColumnIndex, hit.RowIndex)})
+                                               Application.DoEvents()
+                                               DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                               Application.DoEvents()
+                                           End Sub)
+        Finally
+            Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonCode = 'M44'")
+            ClientSettings.Restore(departments, bumonKanri)
+        End Try
+        Assert.Empty(job.Errors)
+        Assert.Equal(False, covers)
+    End Sub
+
     ''' <summary>Stores a department of the kind through the gateway the screen saves with.</summary>
     Private Shared Sub Store(context As Jalnorex.Ixvorio.Framework.Data.UserContextData, kind As String, code As String, name As String)
         Dim gw As New ZaiBmHaifuShukeiInputBusinessLogicGW()
