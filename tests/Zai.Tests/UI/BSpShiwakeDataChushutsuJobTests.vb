@@ -47,7 +47,9 @@ Public Class BSpShiwakeDataChushutsuJobTests
     <Fact>
     Public Sub PatternSettingsHeadTheirLists()
         Dim heads As New List(Of String)()
-        Dim job As New BMenuJob(Function(f) False)
+        Dim closed As Boolean
+        ' Leaving asks whether to store the pattern name: No.
+        Dim job As New BMenuJob(Function(f) Not TypeOf f Is Jalnorex.Ixvorio.Framework.UI.FormBase AndAlso BMenuJob.No(f))
         job.Run("mnuSpShiwakeDataChushutsu", Sub(screen)
                                                  BMenuJob.Press(screen, 7)
                                                  Dim settings As Form = Application.OpenForms.Cast(Of Form)().Single(Function(f) f.Name = "frmZaiSpChushutsuKomokuSettei")
@@ -55,9 +57,14 @@ Public Class BSpShiwakeDataChushutsuJobTests
                                                      Dim view As DataGridView = settings.Controls.Find(name, True).Single().Controls.OfType(Of DataGridView)().Single()
                                                      heads.AddRange(view.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible AndAlso c.Width > 2).Select(Function(c) c.HeaderText))
                                                  Next
+                                                 ' Its 終了, as the user leaves it (a settings screen left open keeps later menus from ending).
+                                                 BMenuJob.Press(settings, 12)
+                                                 Application.DoEvents()
+                                                 closed = settings.IsDisposed
                                              End Sub)
         Assert.Empty(job.Errors)
         Assert.Equal({"選択項目", "抽出項目"}, heads)
+        Assert.True(closed, "the settings screen stayed open; messages: " & String.Join(" | ", job.Messages))
     End Sub
 
 End Class
