@@ -160,7 +160,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                     x += 96
                 Next
                 f.ClientSize = New Size(444, 164)
-                result.DialogResult = f.ShowDialog()
+                result.DialogResult = ReturningFocus(AddressOf f.ShowDialog)
                 result.IsCheckBox = showCheckBox AndAlso chk.Checked
             End Using
             Return result
@@ -503,7 +503,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                     x += 106
                 Next
                 f.ClientSize = New Size(Math.Max(444, x + 6), 140)
-                f.ShowDialog()
+                UIUtil.ReturningFocus(AddressOf f.ShowDialog)
             End Using
             Return result
         End Function

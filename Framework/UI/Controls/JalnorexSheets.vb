@@ -404,7 +404,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Dim d As Decimal
             If ne IsNot Nothing AndAlso value IsNot Nothing AndAlso Not IsDBNull(value) _
                 AndAlso Decimal.TryParse(value.ToString(), d) AndAlso (d > ne.MaxValue OrElse d < ne.MinValue) Then
-                MessageBox.Show(overflowMessage, Me.FindForm()?.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                UIUtil.ReturningFocus(Function() MessageBox.Show(overflowMessage, Me.FindForm()?.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning))
                 Return
             End If
             Controller.SetDBValue(position, value)
@@ -702,7 +702,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Dim d As Decimal
             If ne IsNot Nothing AndAlso value IsNot Nothing AndAlso Not IsDBNull(value) _
                 AndAlso Decimal.TryParse(value.ToString(), d) AndAlso (d > ne.MaxValue OrElse d < ne.MinValue) Then
-                MessageBox.Show(overflowMessage, Me.FindForm()?.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                UIUtil.ReturningFocus(Function() MessageBox.Show(overflowMessage, Me.FindForm()?.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning))
                 Return
             End If
             Controller.SetDBValue(position, value)
