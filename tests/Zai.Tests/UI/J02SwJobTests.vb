@@ -25,20 +25,21 @@ Public Class J02SwJobTests
     End Sub
 
     ''' <summary>
-    ''' 02-31: with April chosen on the month selector, a voucher typed into the input area (No. 77, 4/10, 普通預金 131 to
+    ''' 02-31: with April chosen on the month selector, a voucher typed key by key where the focus goes, Enter to go on (No. 77, 4/10, 普通預金 131 to
     ''' 売上高 511, 120,000 at the credit side's 10% outside tax) shows its tax 12,000; 確認 (F10) puts it into the list above
-    ''' (No., accounts, amount and tax), and 伝票番号 (F11) with its number typed brings it back into the input area. Closing the
+    ''' (No., accounts, amount and tax), and 伝票番号 (F11) with its number typed in its dialog brings it back into the input area. Closing the
     ''' screen (F12) saves it with its tax and leaves no client lock; on the screen pressed open again, 確認 with no voucher
     ''' typed says what is missing, and 伝票番号 with the number brings the saved voucher back.
     ''' </summary>
     <Fact>
     Public Sub AVoucherTypedIsListedFoundAndSavedWithItsTax()
-        Dim typedTax As String = Nothing, listed As String = Nothing, found As String = Nothing, foundSaved As String = Nothing
+        Dim typedTax As String = Nothing, listed As String = Nothing, found As String = Nothing, foundSaved As String = Nothing, typedInto As String = Nothing
+        Dim dialogFocus As New List(Of String)()
         Dim saved As New List(Of String)()
         Dim locksLeft As Integer
         Dim job As New BMenuJob(Function(f)
                                     If TypeOf f Is Jalnorex.Ixvorio.Zai.Sw.UI.frmZaiSwDenpyoNumberSearch Then
-                                        TypeInto(f.Controls.Find("txtDenpyoNumber", True).Single(), "77")
+                                        dialogFocus.Add(Keyboard(f, "77"))
                                         DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
                                         Return True
                                     End If
@@ -52,12 +53,9 @@ Public Class J02SwJobTests
                                              If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then
                                                  ClickMonth(screen.Controls.Find("Button1", True).Single())
                                              End If
-                                             For Each typed In {({"txtDenpyoNumber", "77"}), ({"txtDenpyoDateMonth", "4"}), ({"txtDenpyoDateDay", "10"}),
-                                                                ({"uclKariKamokuCode", "131"}), ({"uclKashiKamokuCode", "511"}), ({"txtKingaku", "120000"})}
-                                                 TypeInto(screen.Controls.Find(typed(0), True).Single(), typed(1))
-                                             Next
-                                             screen.Controls.Find("uclTekiyo", True).Single().Focus()
-                                             Application.DoEvents()
+                                             ' No., month, day, the internal-transaction box, the debit account and its four tax fields,
+                                             ' the credit account and its four, the amount: each typed where the focus is, Enter to go on.
+                                             typedInto = Keyboard(screen, "77~4~10~~131~~~~~511~~~~~120000~")
                                              typedTax = screen.Controls.Find("txtShohizeigaku", True).Single().Text
                                              BMenuJob.Press(screen, 10)
                                              Dim list = DirectCast(screen.Controls.Find("dgdShiwakeDenpyo", True).Single(), GrapeCity.Win.ElTabelle.MultiRowSheet)
@@ -93,6 +91,8 @@ Public Class J02SwJobTests
             End Using
         End Try
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("txtDenpyoNumber txtDenpyoDateMonth txtDenpyoDateDay uclKariKamokuCode uclKashiKamokuCode txtKingaku", typedInto)
+        Assert.Equal({"txtDenpyoNumber", "txtDenpyoNumber"}, dialogFocus)
         Assert.Equal("12,000", typedTax)
         Assert.Equal("131 511 120,000 12,000", listed)
         Assert.Equal("77 131 511 120,000 12,000", found)
@@ -101,6 +101,45 @@ Public Class J02SwJobTests
         Assert.Equal({"2026-04-10 2 5 120000 12000"}, saved)
         Assert.Equal(0, locksLeft)
     End Sub
+
+    ''' <summary>
+    ''' Keys from the keyboard to the control that has the focus, as the message loop hands them on: digits as typed
+    ''' characters, "~" as Enter. Returns the names of the fields that took the digits, in turn.
+    ''' </summary>
+    Private Shared Function Keyboard(form As Form, keys As String) As String
+        Dim took As New List(Of String)()
+        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each ch As Char In keys
+            Dim focused As Control = FocusedIn(form)
+            If focused Is Nothing Then Continue For
+            Dim key As New IntPtr(If(ch = "~"c, Windows.Forms.Keys.Enter, Windows.Forms.Keys.D0 + AscW(ch) - AscW("0"c)))
+            Dim down As Message = Message.Create(focused.Handle, &H100, key, IntPtr.Zero)
+            If focused.PreProcessControlMessage(down) <> PreProcessControlState.MessageProcessed Then
+                wndProc.Invoke(focused, New Object() {down})
+                Dim typed As Message = Message.Create(focused.Handle, &H102, New IntPtr(If(ch = "~"c, 13, AscW(ch))), IntPtr.Zero)
+                If focused.PreProcessControlMessage(typed) <> PreProcessControlState.MessageProcessed Then wndProc.Invoke(focused, New Object() {typed})
+                wndProc.Invoke(focused, New Object() {Message.Create(focused.Handle, &H101, key, IntPtr.Zero)})
+                If ch <> "~"c Then
+                    Dim field As Control = focused
+                    While Not (TypeOf field.Parent Is Form OrElse field.Parent.Name.StartsWith("pnl"))
+                        field = field.Parent
+                    End While
+                    If took.LastOrDefault() <> field.Name Then took.Add(field.Name)
+                End If
+            End If
+            Application.DoEvents()
+        Next
+        Return String.Join(" ", took)
+    End Function
+
+    ''' <summary>The control the keyboard reaches: the form's active control, down through the user controls.</summary>
+    Private Shared Function FocusedIn(form As Form) As Control
+        Dim c As Control = form.ActiveControl
+        While TypeOf c Is ContainerControl AndAlso DirectCast(c, ContainerControl).ActiveControl IsNot Nothing
+            c = DirectCast(c, ContainerControl).ActiveControl
+        End While
+        Return c
+    End Function
 
     ''' <summary>A left click on a month of the month selector, with the pointer over it (the selector reads the pointer).</summary>
     Private Shared Sub ClickMonth(month As Control)
