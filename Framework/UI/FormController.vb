@@ -222,7 +222,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                                       End Sub
             End If
             Try
-                Dim result As DialogResult = If(parent IsNot Nothing, form.ShowDialog(parent), form.ShowDialog())
+                Dim result As DialogResult = UIUtil.ReturningFocus(Function() If(parent IsNot Nothing, form.ShowDialog(parent), form.ShowDialog()))
                 Return result
             Finally
                 If fb IsNot Nothing Then RemoveNode(fb, False)
