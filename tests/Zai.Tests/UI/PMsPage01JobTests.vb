@@ -51,6 +51,36 @@ Public Class PMsPage01JobTests
     End Sub
 
     ''' <summary>
+    ''' 01-31: 次へ to the last page, 全社人数登録・訂正: its sheet heads the three headcounts and their total in words over
+    ''' the thirteen month rows.
+    ''' </summary>
+    <Fact>
+    Public Sub HeadcountPageHeadsItsColumnsOverTheMonths()
+        Dim headers As String = Nothing, rows As Integer
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            job.Run("mnuMsBasicInfoInput", Sub(screen)
+                                               Dim tree = DirectCast(screen, TreeInputBase2)
+                                               For i As Integer = 1 To 5
+                                                   DirectCast(screen.Controls.Find("btnBaseMoveNext", True).Single(), Button).PerformClick()
+                                                   Application.DoEvents()
+                                               Next
+                                               Dim sheet = DirectCast(tree.CurrentPage.Controls.Find("shtZenshaNinzu", True).Single(), Sheet)
+                                               Dim view As DataGridView = BMenuJob.GridView(sheet)
+                                               headers = String.Join(",", view.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.HeaderText))
+                                               rows = view.Rows.Count
+                                               screen.Close()
+                                               Application.DoEvents()
+                                           End Sub)
+        Finally
+            Exec("DELETE FROM M_ZaiZenshaNinzu WHERE JimushoID = '0001' AND NaibuID = 1")
+        End Try
+        Assert.Empty(job.Errors)
+        Assert.Equal("役員人数（人）,営業人数（人）,製造人数（人）,合計（人）", headers)
+        Assert.Equal(13, rows)
+    End Sub
+
+    ''' <summary>
     ''' 01-32: the account list shows its columns; the code typed into the head-search box moves to its row; a name typed
     ''' over it is saved by 確認 and shown again when the screen is reopened from the menu, its billing class (請求) kept;
     ''' F9's print screen prints the account list (PDF) with the new name.
