@@ -97,6 +97,43 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             If TypeOf m_Appearance.Image Is Image Then Me.Image = DirectCast(m_Appearance.Image, Image)
         End Sub
 
+        ''' <summary>
+        ''' Mono's stand-in fonts space lines wider than the Designer's (MS UI Gothic): a note wrapped to several lines, which
+        ''' its Designer's height holds, loses its last line. Such a label grows down to hold its text, within its parent
+        ''' and above the controls under it.
+        ''' </summary>
+        Private Sub FitWrappedText()
+            If AutoSize OrElse Parent Is Nothing OrElse Not IsHandleCreated OrElse String.IsNullOrEmpty(Text) OrElse m_Fitting Then Return
+            Dim needed As Integer
+            Using g As Graphics = CreateGraphics()
+                needed = CInt(Math.Ceiling(g.MeasureString(Text, Font, Math.Max(1, ClientSize.Width - MyBase.Padding.Horizontal)).Height)) + MyBase.Padding.Vertical
+            End Using
+            If needed <= ClientSize.Height OrElse needed < 2 * Font.Height Then Return
+            Dim limit As Integer = Parent.ClientSize.Height
+            For Each c As Control In Parent.Controls
+                If c IsNot Me AndAlso c.Visible AndAlso c.Top >= Bottom AndAlso c.Left < Right AndAlso c.Right > Left Then limit = Math.Min(limit, c.Top)
+            Next
+            m_Fitting = True
+            Height = Math.Max(Height, Math.Min(Height + needed - ClientSize.Height, limit - Top))
+            m_Fitting = False
+        End Sub
+        Private m_Fitting As Boolean
+
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            FitWrappedText()
+        End Sub
+
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            MyBase.OnTextChanged(e)
+            FitWrappedText()
+        End Sub
+
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            FitWrappedText()
+        End Sub
+
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             ' 外観は設定後にも項目ごとに変更されるため、描画の都度反映します
             If m_Appearance IsNot Nothing Then

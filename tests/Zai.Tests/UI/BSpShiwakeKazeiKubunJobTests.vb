@@ -13,6 +13,23 @@ Public Class BSpShiwakeKazeiKubunJobTests
 
     Private Const SerialNumber As Integer = 99461
 
+    ''' <summary>13-36 opened from its menu button: the blue note in its frame holds its last line (消費税区分が設定されている仕訳は…).</summary>
+    <Fact>
+    Public Sub TheNoteShowsItsLastLine()
+        Dim needed As Single, shown As Integer
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuSpShiwakeKazeiKubunSettei", Sub(screen)
+                                                    Dim note As Label = DirectCast(screen.Controls.Find("lblKakuteiTsuki1", True).Single(), Label)
+                                                    Using g As Drawing.Graphics = note.CreateGraphics()
+                                                        needed = g.MeasureString(note.Text, note.Font, note.ClientSize.Width).Height
+                                                    End Using
+                                                    shown = Math.Min(note.ClientSize.Height, note.Parent.ClientSize.Height - note.Top)
+                                                    screen.Close()
+                                                End Sub)
+        Assert.Empty(job.Errors)
+        Assert.True(needed <= shown, String.Format("the note needs {0} px, shows {1}", needed, shown))
+    End Sub
+
     <Fact>
     Public Sub F10GivesTheVoucherItsAccountsTaxCategory()
         Dim kashiKazei As Object = Nothing
