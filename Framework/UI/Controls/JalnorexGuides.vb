@@ -114,6 +114,13 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             End Get
         End Property
 
+        ''' <summary>ガイドの対象: 入力欄、複数行シート、またはセルに付くシート(TargetWorkSheet)</summary>
+        Friend ReadOnly Property AnchorControl As Control
+            Get
+                Return If(TargetControl, If(CType(TargetMRowSheet, Control), TargetWorkSheet))
+            End Get
+        End Property
+
         ''' <summary>データを一覧にしてガイドを表示します</summary>
         Public Sub DisplayGuide(ByVal ds As DataSet)
             If ds Is Nothing OrElse ds.Tables.Count = 0 Then Return
@@ -140,7 +147,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             m_GuideForm.GuideView = m_GuideView
             RefreshGuide()
             m_GuideForm.SetGuidePosition()
-            Dim anchor As Control = If(TargetControl, CType(TargetMRowSheet, Control))
+            Dim anchor As Control = AnchorControl
             If Not m_GuideForm.Visible Then
                 m_GuideForm.Show(If(anchor IsNot Nothing, anchor.FindForm(), Nothing))
                 ' Mono activates a form it shows: the focus goes back to the field the user types in
@@ -416,15 +423,21 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         ''' <summary>ガイドの対象(入力欄・シート)の下に画面を置きます</summary>
         Public Sub SetGuidePosition()
             If Guide Is Nothing Then Return
-            Dim anchor As Control = If(Guide.TargetControl, CType(Guide.TargetMRowSheet, Control))
+            Dim anchor As Control = Guide.AnchorControl
             If anchor Is Nothing OrElse Not anchor.IsHandleCreated Then Return
-            Dim p As Point = anchor.PointToScreen(New Point(0, anchor.Height))
+            ' a guide on a sheet's cell (TargetWorkSheet) stands by that cell
+            Dim box As Rectangle = anchor.RectangleToScreen(New Rectangle(Point.Empty, anchor.Size))
+            If anchor Is Guide.TargetWorkSheet AndAlso TypeOf Guide.TargetWorkSheetPosition Is Position Then
+                Dim cell As Rectangle = Guide.TargetWorkSheet.PositionToRectangle(DirectCast(Guide.TargetWorkSheetPosition, Position))
+                If Not cell.IsEmpty Then box = anchor.RectangleToScreen(cell)
+            End If
+            Dim p As Point = New Point(box.Left, box.Bottom)
             Dim area As Rectangle = Screen.FromControl(anchor).WorkingArea
             ' TopLeft: the guide's bottom-left at the target's top-left (it opens above the target where there is room, else below it)
-            If Guide.GuidePosition = JalnorexGuide2.GuidePos.TopLeft AndAlso anchor.PointToScreen(Point.Empty).Y - Me.Height >= area.Top Then p.Y = anchor.PointToScreen(Point.Empty).Y - Me.Height
-            If p.Y + Me.Height > area.Bottom Then p.Y = Math.Max(area.Top, anchor.PointToScreen(Point.Empty).Y - Me.Height)
+            If Guide.GuidePosition = JalnorexGuide2.GuidePos.TopLeft AndAlso box.Top - Me.Height >= area.Top Then p.Y = box.Top - Me.Height
+            If p.Y + Me.Height > area.Bottom Then p.Y = Math.Max(area.Top, box.Top - Me.Height)
             ' BottomRight: the guide's left at the target's right edge (it opens beside the target, not over it)
-            If Guide.GuidePosition = JalnorexGuide2.GuidePos.BottomRight Then p.X += anchor.Width
+            If Guide.GuidePosition = JalnorexGuide2.GuidePos.BottomRight Then p.X += box.Width
             If p.X + Me.Width > area.Right Then p.X = Math.Max(area.Left, area.Right - Me.Width)
             Me.StartPosition = FormStartPosition.Manual
             Me.Location = p

@@ -80,6 +80,33 @@ Public Class PMsPage01JobTests
         Assert.Equal(13, rows)
     End Sub
 
+    ''' <summary>01-32: the tax-kind guide that entering a row's 課税種別 cell opens stands under that cell (not where the window system puts a new window).</summary>
+    <Fact>
+    Public Sub TaxKindGuideOpensUnderItsCell()
+        Dim cell As Drawing.Rectangle, guide As Drawing.Rectangle
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuMsKanjoKamokuInput", Sub(screen)
+                                             Dim sheet = DirectCast(screen.Controls.Find("shtKanjoKamoku", True).Single(), Sheet)
+                                             Dim view As DataGridView = BMenuJob.GridView(sheet)
+                                             ' the account guide the screen opens first is closed, as its user does (×)
+                                             For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(g) TypeOf g Is JalnorexGuideForm2).ToList()
+                                                 f.Close()
+                                             Next
+                                             view.Focus()
+                                             view.CurrentCell = view(8, 1)
+                                             Application.DoEvents()
+                                             cell = sheet.RectangleToScreen(sheet.PositionToRectangle(New Position(8, 1)))
+                                             Dim shown As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) TypeOf f Is JalnorexGuideForm2 AndAlso f.Visible AndAlso f.Text = "課税区分")
+                                             If shown IsNot Nothing Then guide = shown.Bounds : shown.Close()
+                                             screen.Close()
+                                             Application.DoEvents()
+                                         End Sub)
+        Assert.Empty(job.Errors)
+        Assert.False(guide.IsEmpty, "no guide opened")
+        Assert.Equal(cell.Bottom, guide.Top)
+        Assert.False(guide.IntersectsWith(cell), "the guide covers its cell")
+    End Sub
+
     ''' <summary>
     ''' 01-32: the account list shows its columns; the code typed into the head-search box moves to its row; a name typed
     ''' over it is saved by 確認 and shown again when the screen is reopened from the menu, its billing class (請求) kept;
