@@ -51,6 +51,63 @@ Public Class PMsPage01JobTests
     End Sub
 
     ''' <summary>
+    ''' 01-31: 次へ to the last page, 全社人数登録・訂正: its sheet heads the three headcounts and their total in words over
+    ''' the thirteen month rows.
+    ''' </summary>
+    <Fact>
+    Public Sub HeadcountPageHeadsItsColumnsOverTheMonths()
+        Dim headers As String = Nothing, rows As Integer
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            job.Run("mnuMsBasicInfoInput", Sub(screen)
+                                               Dim tree = DirectCast(screen, TreeInputBase2)
+                                               For i As Integer = 1 To 5
+                                                   DirectCast(screen.Controls.Find("btnBaseMoveNext", True).Single(), Button).PerformClick()
+                                                   Application.DoEvents()
+                                               Next
+                                               Dim sheet = DirectCast(tree.CurrentPage.Controls.Find("shtZenshaNinzu", True).Single(), Sheet)
+                                               Dim view As DataGridView = BMenuJob.GridView(sheet)
+                                               headers = String.Join(",", view.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.HeaderText))
+                                               rows = view.Rows.Count
+                                               screen.Close()
+                                               Application.DoEvents()
+                                           End Sub)
+        Finally
+            Exec("DELETE FROM M_ZaiZenshaNinzu WHERE JimushoID = '0001' AND NaibuID = 1")
+        End Try
+        Assert.Empty(job.Errors)
+        Assert.Equal("役員人数（人）,営業人数（人）,製造人数（人）,合計（人）", headers)
+        Assert.Equal(13, rows)
+    End Sub
+
+    ''' <summary>01-32: the tax-kind guide that entering a row's 課税種別 cell opens stands under that cell (not where the window system puts a new window).</summary>
+    <Fact>
+    Public Sub TaxKindGuideOpensUnderItsCell()
+        Dim cell As Drawing.Rectangle, guide As Drawing.Rectangle
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuMsKanjoKamokuInput", Sub(screen)
+                                             Dim sheet = DirectCast(screen.Controls.Find("shtKanjoKamoku", True).Single(), Sheet)
+                                             Dim view As DataGridView = BMenuJob.GridView(sheet)
+                                             ' the account guide the screen opens first is closed, as its user does (×)
+                                             For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(g) TypeOf g Is JalnorexGuideForm2).ToList()
+                                                 f.Close()
+                                             Next
+                                             view.Focus()
+                                             view.CurrentCell = view(8, 1)
+                                             Application.DoEvents()
+                                             cell = sheet.RectangleToScreen(sheet.PositionToRectangle(New Position(8, 1)))
+                                             Dim shown As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) TypeOf f Is JalnorexGuideForm2 AndAlso f.Visible AndAlso f.Text = "課税区分")
+                                             If shown IsNot Nothing Then guide = shown.Bounds : shown.Close()
+                                             screen.Close()
+                                             Application.DoEvents()
+                                         End Sub)
+        Assert.Empty(job.Errors)
+        Assert.False(guide.IsEmpty, "no guide opened")
+        Assert.Equal(cell.Bottom, guide.Top)
+        Assert.False(guide.IntersectsWith(cell), "the guide covers its cell")
+    End Sub
+
+    ''' <summary>
     ''' 01-32: the account list shows its columns; the code typed into the head-search box moves to its row; a name typed
     ''' over it is saved by 確認 and shown again when the screen is reopened from the menu, its billing class (請求) kept;
     ''' F9's print screen prints the account list (PDF) with the new name.
