@@ -332,6 +332,13 @@ Namespace GrapeCity.Win.ElTabelle
                 Next
                 View.RowHeadersWidth = rowCaptions.Max(Function(t) TextRenderer.MeasureText(If(t, ""), View.Font).Width) + 16
             End If
+            ' the first cell the view takes itself is never one that can't be activated: the next of its row that can
+            Dim cur As DataGridViewCell = View.CurrentCell
+            If cur IsNot Nothing AndAlso m_LastRow < 0 AndAlso Not CanEnter(cur.RowIndex, cur.ColumnIndex) Then
+                For c As Integer = cur.ColumnIndex + 1 To cols - 1
+                    If CanEnter(cur.RowIndex, c) Then View.CurrentCell = View(c, cur.RowIndex) : Exit For
+                Next
+            End If
             View.Invalidate()
         End Sub
 

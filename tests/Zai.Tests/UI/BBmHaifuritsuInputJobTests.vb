@@ -59,4 +59,35 @@ Public Class BBmHaifuritsuInputJobTests
         Assert.Equal(1D, CDec(rate))
     End Sub
 
+    ''' <summary>
+    ''' The common-cost department's code typed, 終了 (F12) at once closes the screen without an error, saving the
+    ''' accounts' bases as listed (the sheet's cursor starts on the basis column, not on the account code).
+    ''' </summary>
+    <Fact>
+    Public Sub EndRightAfterTheCodeClosesAndSaves()
+        Dim closed As Boolean, saved As Object = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}},
+            Sub()
+                Try
+                    Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, @p0, 'K35', N'K35共通', '', '1', '0', '0', '0', 1)", Kyotsuhi)
+                    job.Run("mnuBmHaifuritsuInput", Sub(screen)
+                                                        Dim code As Control = screen.Controls.Find("uclBumonCode", True).Single()
+                                                        J02SwJobTests.TypeInto(code, "K35")
+                                                        PMsPage01JobTests.Validated(code)
+                                                        BMenuJob.Press(screen, 12)
+                                                        closed = screen.IsDisposed OrElse Not screen.Visible
+                                                    End Sub)
+                    saved = Db.Scalar("SELECT HaifuKijunCode FROM M_ZaiHaifuKijun WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0 AND KamokuNaibuID = 7", Kyotsuhi)
+                Finally
+                    Db.Exec("DELETE FROM M_ZaiHaifuKijun WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", Kyotsuhi)
+                    Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", Kyotsuhi)
+                End Try
+            End Sub)
+        Assert.Empty(job.Errors)
+        Assert.DoesNotContain(job.Messages, Function(m) m.Contains("エラー"))
+        Assert.True(closed)
+        Assert.Equal("0", CStr(saved))
+    End Sub
+
 End Class
