@@ -118,7 +118,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Heisei
         End Enum
 
-        ''' <summary>最後の欄(または最初の欄から前へ)をキーで抜けるときに発生します</summary>
+        ''' <summary>最後の欄(または最初の欄から前へ)をキーで抜けたとき(フォーカスが移った後)に発生します</summary>
         Public Event KeyExit(ByVal sender As Object, ByVal e As KeyExitEventArgs)
 
         Public ReadOnly cmbEra As New JalnorexDatePartEditor() With {.Name = "cmbEra"}
@@ -468,12 +468,9 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                         ps(nextIndex).Focus()
                         ps(nextIndex).SelectAll()
                     Else
-                        Dim e As New KeyExitEventArgs(key)
-                        RaiseEvent KeyExit(Me, e)
-                        If Not e.Cancel Then
-                            Dim container As Control = If(Me.FindForm(), Me.Parent)
-                            If container IsNot Nothing Then container.SelectNextControl(Me, forward, True, True, True)
-                        End If
+                        Dim container As Control = If(Me.FindForm(), Me.Parent)
+                        If container IsNot Nothing Then container.SelectNextControl(Me, forward, True, True, True)
+                        RaiseEvent KeyExit(Me, New KeyExitEventArgs(key))
                     End If
                     Return True
                 End If

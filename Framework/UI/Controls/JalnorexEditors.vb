@@ -4,7 +4,7 @@ Imports GrapeCity.Win.Input
 Namespace Jalnorex.Ixvorio.Framework.UI
 
     ''' <summary>
-    ''' 入力欄に共通の処理:Enter/Tab/矢印キーで欄を抜けるときの KeyExit イベントとショートカット、
+    ''' 入力欄に共通の処理:Enter/Tab/矢印キーで欄を抜けたとき(フォーカスが移った後)の KeyExit イベントとショートカット、
     ''' フォーカス時の色、エラー表示。
     ''' </summary>
     Friend NotInheritable Class EditorSupport
@@ -145,9 +145,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Dim key As ExitKeys = EditorSupport.GetExitKey(keyData, Me.SelectionStart = 0 AndAlso Me.SelectionLength = 0,
                                                             Me.SelectionStart >= Me.TextLength, Me.Multiline)
             If key <> ExitKeys.None Then
-                Dim e As New KeyExitEventArgs(key)
-                RaiseEvent KeyExit(Me, e)
-                If Not e.Cancel Then EditorSupport.MoveFocus(Me, key, Shortcuts, keyData)
+                EditorSupport.MoveFocus(Me, key, Shortcuts, keyData)
+                RaiseEvent KeyExit(Me, New KeyExitEventArgs(key))
                 Return True
             End If
             Return MyBase.ProcessDialogKey(keyData)
@@ -511,9 +510,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                 Dim key As ExitKeys = EditorSupport.GetExitKey(keyData, False, False, False)
                 If key = ExitKeys.Up OrElse key = ExitKeys.Down Then key = ExitKeys.None
                 If key <> ExitKeys.None Then
-                    Dim e As New KeyExitEventArgs(key)
-                    RaiseEvent KeyExit(Me, e)
-                    If Not e.Cancel Then EditorSupport.MoveFocus(Me, key, Shortcuts, keyData)
+                    EditorSupport.MoveFocus(Me, key, Shortcuts, keyData)
+                    RaiseEvent KeyExit(Me, New KeyExitEventArgs(key))
                     Return True
                 End If
             End If

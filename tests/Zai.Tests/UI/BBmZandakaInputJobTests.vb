@@ -5,7 +5,7 @@ Imports Jalnorex.Ixvorio.Framework.UI
 ''' <summary>
 ''' The department balance job of 060 (mnuBmZandakaInput, frmZaiBmZandakaInput): after a department code and the
 ''' month (経過月 13, the settlement month: the months from the journal's start month April on come from vouchers and
-''' stay locked) are entered, the account code 511 typed into 科目コード puts the cursor on that account's balance
+''' stay locked) are typed with the keyboard (Enter and Tab from box to box), the account code 511 typed into 科目コード puts the cursor on that account's balance
 ''' (残高, not its name), and a balance typed there is stored for that department, account and the current period
 ''' when 確認 is pressed (which then clears the screen for the next department, as its code says, rather than closing
 ''' it). Department, balance rows and the account's setting are the test's own and put back at the end.
@@ -17,7 +17,7 @@ Public Class BBmZandakaInputJobTests
 
     <Fact>
     Public Sub ConfirmStoresTheTypedMonthAmountOfTheDepartment()
-        Dim listed As String = Nothing
+        Dim listed As String = Nothing, month As String = Nothing
         Dim stored As New List(Of String)()
         Dim job As New BMenuJob(Function(f) False)
         Using con As SqlConnection = Connection.Create("Pap05DB")
@@ -29,14 +29,19 @@ Public Class BBmZandakaInputJobTests
                 Exec(con, "INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, @p0, 'B49', N'B49部門', '', '0', '0', '0', '0', 1)", BumonNaibuID)
                 Exec(con, "UPDATE M_ZaiKanjoKamoku SET BumonShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuCode = 511")
                 job.Run("mnuBmZandakaInput", Sub(screen)
-                                                 Dim code As Control = screen.Controls.Find("uclBumonCode", True).Single().Controls.Find("txtBumonCode", True).Single()
-                                                 code.Text = "B49"
-                                                 GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(code, New Object() {EventArgs.Empty})
-                                                 Application.DoEvents()
-                                                 ' The month the figures are for (経過月): 13, the settlement month.
-                                                 Dim month = screen.Controls.Find("uclKeikaTsuki", True).Single()
-                                                 J02SwJobTests.TypeInto(month.Controls.Find("txtTsukiAppoint", True).Single(), "13")
-                                                 PMsPage01JobTests.Validated(month)
+                                                 screen.Controls.Find("uclBumonCode", True).Single().Controls.Find("txtBumonCode", True).Single().Focus()
+                                                 ' Keys into the focused box: the code, Enter (to 月別入力), Tab (入力年月), Tab (経過月), the month
+                                                 ' the figures are for: 13, the settlement month, Enter.
+                                                 For Each key As Object In New Object() {"B49", Keys.Enter, Keys.Tab, Keys.Tab, "13", Keys.Enter}
+                                                     Dim target As Control = Focused(screen)
+                                                     If TypeOf key Is String Then
+                                                         BMenuJob.Type(target, CStr(key))
+                                                     ElseIf Not target.PreProcessMessage(Message.Create(target.Handle, &H100, New IntPtr(CInt(key)), IntPtr.Zero)) Then
+                                                         Throw New InvalidOperationException(key.ToString() & " not taken by " & target.Name)
+                                                     End If
+                                                     Application.DoEvents()
+                                                 Next
+                                                 month = screen.Controls.Find("txtTsukiAppoint", True).Single().Text
                                                  Dim sheet = DirectCast(screen.Controls.Find("shtBumonKamokuZandakaTsuki", True).Single(), JalnorexSheetEx)
                                                  Dim kamoku As Control = screen.Controls.Find("uclAtamadashiKamokuCode", True).Single()
                                                  J02SwJobTests.TypeInto(kamoku, "511")
@@ -66,6 +71,7 @@ Public Class BBmZandakaInputJobTests
             End Try
         End Using
         Assert.Empty(job.Errors)
+        Assert.Equal("13", month)
         Assert.Equal("511 column 4", listed)
         Assert.Equal(New String() {"511 1 0 70000"}, stored.ToArray())
     End Sub
@@ -97,6 +103,16 @@ Public Class BBmZandakaInputJobTests
         Assert.Contains(job.Messages, Function(m) m.Contains("部門コードが正しくありません"))
         Assert.True(closed)
     End Sub
+
+    ''' <summary>The control the keyboard's keys go to.</summary>
+    Private Shared Function Focused(ByVal parent As Control) As Control
+        For Each c As Control In parent.Controls
+            If c.Focused Then Return c
+            Dim inner As Control = Focused(c)
+            If inner IsNot Nothing Then Return inner
+        Next
+        Return Nothing
+    End Function
 
     Private Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)
         Using cmd As New SqlCommand(sql, con)
