@@ -13,7 +13,8 @@
 --   DenpyoMonth is 13 for those, as the screens keep month 13 (083 frmZaiSwZaimu2InputBase.11.vb).
 -- Columns: the voucher's own columns, and the codes and names the screens put into a row they build themselves (083
 --   frmZaiSwZaimu2InputBase.11.vb GetInputAreaTannitsuDenpyo): account/sub-account display names (HyojiName) and codes,
---   department codes, confirmation mark name, sticky note (M_ZaiFusen, FusenDeleteKbn when it has no colour), and the
+--   department codes, tax category names (M_ZaiKazeiKbn.ShiwakeKazeiName, as the â€ãÊ box's
+--   GetKazeiKbnName gives them), confirmation mark name, sticky note (M_ZaiFusen, FusenDeleteKbn when it has no colour), and the
 --   marks shown for deleted (çÌ) and settlement (åà, KessanKbn 1 or 2) vouchers; TanitsuUIKanriID, the row key, is the
 --   voucher's SerialNumber. Columns whose source no code shows are left out (NULL).
 -- ShohizeiTorihikiKbn, ShohizeiKingaku: the tax mark and amount the journal screen's list shows, as the screen puts them into
@@ -45,6 +46,7 @@ SELECT T.SerialNumber AS TanitsuUIKanriID,
        T.KariZeiritsuKbn,
        T.KariKazeiKbn,
        T.KariSeikyuKbn,
+       KariC.ShiwakeKazeiName AS KariKazeiKbnName,
        KariK.HyojiName AS KariKamokuName,
        KariH.HyojiName AS KariHojoName,
        T.KariHasseigaku,
@@ -60,6 +62,7 @@ SELECT T.SerialNumber AS TanitsuUIKanriID,
        T.KashiZeiritsuKbn,
        T.KashiKazeiKbn,
        T.KashiSeikyuKbn,
+       KashiC.ShiwakeKazeiName AS KashiKazeiKbnName,
        KashiK.HyojiName AS KashiKamokuName,
        KashiH.HyojiName AS KashiHojoName,
        T.KashiHasseigaku,
@@ -96,6 +99,8 @@ SELECT T.SerialNumber AS TanitsuUIKanriID,
   LEFT JOIN M_ZaiHojoKamoku AS KashiH ON KashiH.JimushoID = T.JimushoID AND KashiH.NaibuID = T.NaibuID AND KashiH.KamokuNaibuID = T.KashiKamokuNaibuID AND KashiH.HojoNaibuID = T.KashiHojoNaibuID
   LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS KariB ON KariB.JimushoID = T.JimushoID AND KariB.NaibuID = T.NaibuID AND KariB.BumonNaibuID = T.KariBumonNaibuID
   LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS KashiB ON KashiB.JimushoID = T.JimushoID AND KashiB.NaibuID = T.NaibuID AND KashiB.BumonNaibuID = T.KashiBumonNaibuID
+  LEFT JOIN M_ZaiKazeiKbn AS KariC ON KariC.JimushoID = T.JimushoID AND KariC.NaibuID = T.NaibuID AND KariC.KazeiKbn = T.KariKazeiKbn
+  LEFT JOIN M_ZaiKazeiKbn AS KashiC ON KashiC.JimushoID = T.JimushoID AND KashiC.NaibuID = T.NaibuID AND KashiC.KazeiKbn = T.KashiKazeiKbn
   LEFT JOIN M_ZaiKakuninMark AS KM ON KM.JimushoID = T.JimushoID AND KM.NaibuID = T.NaibuID AND KM.KakuninMarkNaibuID = T.KakuninMarkNaibuID
   LEFT JOIN M_ZaiFusen AS F ON F.JimushoID = T.JimushoID AND F.NaibuID = T.NaibuID AND F.SerialNumber = T.SerialNumber
  WHERE T.JimushoID = @JimushoID

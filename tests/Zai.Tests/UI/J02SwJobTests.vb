@@ -61,7 +61,7 @@ Public Class J02SwJobTests
                                              Dim list = DirectCast(screen.Controls.Find("dgdShiwakeDenpyo", True).Single(), GrapeCity.Win.ElTabelle.MultiRowSheet)
                                              For r As Integer = 0 To list.MaxMRows - 1
                                                  If list(r, 4, 0).Text = "77" Then
-                                                     listed = String.Join(" ", list(r, 7, 0).Text, list(r, 12, 0).Text, list(r, 16, 0).Text, list(r, 17, 2).Text)
+                                                     listed = String.Join(" ", list(r, 7, 0).Text, list(r, 12, 0).Text, list(r, 16, 0).Text, list(r, 17, 2).Text, list(r, 14, 2).Text)
                                                  End If
                                              Next
                                              Dim inputArea = Function(f As Form) String.Join(" ", {"txtDenpyoNumber", "uclKariKamokuCode", "uclKashiKamokuCode", "txtKingaku", "txtShohizeigaku"}.
@@ -94,7 +94,7 @@ Public Class J02SwJobTests
         Assert.Equal("txtDenpyoNumber txtDenpyoDateMonth txtDenpyoDateDay uclKariKamokuCode uclKashiKamokuCode txtKingaku", typedInto)
         Assert.Equal({"txtDenpyoNumber", "txtDenpyoNumber"}, dialogFocus)
         Assert.Equal("12,000", typedTax)
-        Assert.Equal("131 511 120,000 12,000", listed)
+        Assert.Equal("131 511 120,000 12,000 課税売上", listed)
         Assert.Equal("77 131 511 120,000 12,000", found)
         Assert.Contains(job.Messages, Function(m) m.Contains("伝票番号を入力してください。"))
         Assert.Equal("77 131 511 120,000 12,000", foundSaved)
