@@ -398,8 +398,12 @@ Namespace GrapeCity.Win.ElTabelle
             e.Handled = True
         End Sub
 
+        ''' <summary>The cell an edit commits into, as it was before (Nothing before the first commit of an edit)</summary>
+        Protected BeforeEdit As Cell
+
         Private Sub View_CellValuePushed(sender As Object, e As DataGridViewCellValueEventArgs) Handles View.CellValuePushed
             Dim c As Cell = GetCell(e.RowIndex, e.ColumnIndex)
+            If BeforeEdit Is Nothing Then BeforeEdit = c.Copy()
             Dim s As String = If(e.Value Is Nothing, "", e.Value.ToString())
             Dim combo As Editors.ComboBoxEditor = TryCast(EditorAt(e.RowIndex, e.ColumnIndex), Editors.ComboBoxEditor)
             If combo IsNot Nothing AndAlso s <> "" AndAlso Not combo.Items.Any(Function(i) i.Text = s) Then
@@ -457,6 +461,7 @@ Namespace GrapeCity.Win.ElTabelle
         End Sub
 
         Private Sub View_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs) Handles View.CellBeginEdit
+            BeforeEdit = Nothing
             If Not IsEditable(e.RowIndex, e.ColumnIndex) Then e.Cancel = True
             ' a check box cell is not typed into: its click (View_CellClick) sets its value, not the mark it shows
             If TypeOf EditorAt(e.RowIndex, e.ColumnIndex) Is Editors.CheckBoxEditor Then e.Cancel = True
@@ -965,9 +970,14 @@ Namespace GrapeCity.Win.ElTabelle
             End Set
         End Property
 
+        ''' <summary>The edited cell while its edit is left (LeaveEdit): the value typed, which the cell takes after the event</summary>
+        Private m_Edited As Cell
+
+        ''' <summary>The current cell; while its edit is left, the editor's (the value typed, the sheet's cell still the one before)</summary>
         <Browsable(False)>
         Public ReadOnly Property ActiveCell As Cell
             Get
+                If m_Edited IsNot Nothing AndAlso m_Edited.GridRow = CurrentRow AndAlso m_Edited.GridColumn = CurrentColumn Then Return m_Edited
                 Return GetCell(CurrentRow, CurrentColumn)
             End Get
         End Property
@@ -1225,7 +1235,22 @@ Namespace GrapeCity.Win.ElTabelle
 
         Protected Overrides Sub OnEditEnded(row As Integer, column As Integer)
             Dim e As New LeaveEditEventArgs() With {.Position = New Position(column, row)}
-            RaiseEvent LeaveEdit(Me, e)
+            ' while the edit is left, the sheet's cell holds its value from before and the active cell the value typed;
+            ' the cell takes the active cell's value (as the handlers left it) once the event is over
+            Dim cell As Cell = FindCell(row, column)
+            If BeforeEdit IsNot Nothing AndAlso cell IsNot Nothing AndAlso BeforeEdit.GridRow = row AndAlso BeforeEdit.GridColumn = column Then
+                m_Edited = cell.Copy()
+                cell.TakeValue(BeforeEdit)
+            End If
+            BeforeEdit = Nothing
+            Try
+                RaiseEvent LeaveEdit(Me, e)
+            Finally
+                If m_Edited IsNot Nothing Then
+                    cell.TakeValue(m_Edited) : cell.ImeMode = m_Edited.ImeMode
+                    m_Edited = Nothing
+                End If
+            End Try
             If e.NewPositionSet Then
                 ' a handler chose the cell to go to after the edit
                 Dim redirect As Position = e.NewPosition

@@ -106,7 +106,7 @@ Public Class J02SwJobTests
     ''' Keys from the keyboard to the control that has the focus, as the message loop hands them on: digits as typed
     ''' characters, "~" as Enter. Returns the names of the fields that took the digits, in turn.
     ''' </summary>
-    Private Shared Function Keyboard(form As Form, keys As String) As String
+    Friend Shared Function Keyboard(form As Form, keys As String) As String
         Dim took As New List(Of String)()
         Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         For Each ch As Char In keys

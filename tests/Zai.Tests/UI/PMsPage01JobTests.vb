@@ -52,24 +52,35 @@ Public Class PMsPage01JobTests
 
     ''' <summary>
     ''' 01-31: 次へ to the last page, 全社人数登録・訂正: its sheet heads the three headcounts and their total in words over
-    ''' the thirteen month rows.
+    ''' the thirteen month rows; 5 typed with the keys into the first month's 役員 cell (Enter), F10 and 確認 save it
+    ''' (answered Yes), and the page opened again from the menu shows it.
     ''' </summary>
     <Fact>
     Public Sub HeadcountPageHeadsItsColumnsOverTheMonths()
-        Dim headers As String = Nothing, rows As Integer
+        Dim headers As String = Nothing, rows As Integer, shownAgain As String = Nothing
         Dim job As New BMenuJob(Function(f) False)
+        Dim toLastPage As Func(Of Form, Sheet) = Function(screen)
+                                                     For i As Integer = 1 To 5
+                                                         DirectCast(screen.Controls.Find("btnBaseMoveNext", True).Single(), Button).PerformClick()
+                                                         Application.DoEvents()
+                                                     Next
+                                                     Return DirectCast(DirectCast(screen, TreeInputBase2).CurrentPage.Controls.Find("shtZenshaNinzu", True).Single(), Sheet)
+                                                 End Function
         Try
             job.Run("mnuMsBasicInfoInput", Sub(screen)
-                                               Dim tree = DirectCast(screen, TreeInputBase2)
-                                               For i As Integer = 1 To 5
-                                                   DirectCast(screen.Controls.Find("btnBaseMoveNext", True).Single(), Button).PerformClick()
-                                                   Application.DoEvents()
-                                               Next
-                                               Dim sheet = DirectCast(tree.CurrentPage.Controls.Find("shtZenshaNinzu", True).Single(), Sheet)
+                                               Dim sheet As Sheet = toLastPage(screen)
                                                Dim view As DataGridView = BMenuJob.GridView(sheet)
                                                headers = String.Join(",", view.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.HeaderText))
                                                rows = view.Rows.Count
-                                               screen.Close()
+                                               BMenuJob.Click(sheet, 0, 0)
+                                               view.Focus()
+                                               J02SwJobTests.Keyboard(screen, "5~")
+                                               BMenuJob.Press(screen, 10)
+                                               DirectCast(DirectCast(screen, TreeInputBase2).CurrentPage.Controls.Find("btnAffirmation", True).Single(), Button).PerformClick()
+                                               Application.DoEvents()
+                                               Dim again As Form = job.Open("mnuMsBasicInfoInput")
+                                               shownAgain = toLastPage(again)(0, 0).Text
+                                               again.Close()
                                                Application.DoEvents()
                                            End Sub)
         Finally
@@ -78,6 +89,7 @@ Public Class PMsPage01JobTests
         Assert.Empty(job.Errors)
         Assert.Equal("役員人数（人）,営業人数（人）,製造人数（人）,合計（人）", headers)
         Assert.Equal(13, rows)
+        Assert.Equal("5", shownAgain)
     End Sub
 
     ''' <summary>01-32: the tax-kind guide that entering a row's 課税種別 cell opens stands under that cell (not where the window system puts a new window).</summary>
