@@ -1530,6 +1530,18 @@ INSERT INTO M_ZaiChohyoHyoKbn (JimushoID, ChohyoNumber, HyoKbn, HyoKbnName, Last
        (N'0001', 5, N'1', N'貸借対照表(資産の部)', N'zai01', N'2026-04-01'),
        (N'0001', 5, N'2', N'貸借対照表(負債・純資産の部)', N'zai01', N'2026-04-01'),
        (N'0001', 5, N'3', N'損益計算書', N'zai01', N'2026-04-01');
+-- Report 1's cost table (table 5, 製造原価報告書, the title 063 ZaiGtHokokushikiShisanhyoA4OutputEdit gives it; table 4
+-- 販管費の内訳 before it, empty: the name 13-61 hides for report 1 of a service business), the table the project
+-- statements read their cost lines from (086 ZaiPjSonnekiOutputCreateLogic, ZaiPjHaifugakuOutputCreateLogic; 13-61 puts
+-- accounts on a line, it makes no line): one line, a number no other line of report 1 has (the project budget matches
+-- lines by number across tables 3-5), holding the purchase account 611
+INSERT INTO M_ZaiChohyoHyoKbn (JimushoID, ChohyoNumber, HyoKbn, HyoKbnName, LastUpdateUserID, LastUpdateTime) VALUES
+       (N'0001', 1, N'4', N'販管費の内訳', N'zai01', N'2026-04-01'),
+       (N'0001', 1, N'5', N'製造原価報告書', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+  VALUES (N'0001', 1, 1, 5, 1, 0, N'0', N'P', N'0', N'0', N'0', N'0', N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+  VALUES (N'0001', 1, 1, 5, 1, N'1', N'0', 6, 611, N'611', 1, N'zai01', N'2026-04-01');
 -- the e-Tax accounts of the CSV closing statements (M_ZaiEtaxKanjoKamoku, 032 ZaiKsCSVKessanshoBusinessLogic and 006
 -- frmZaiKsCSVKessanshoMappingInput): the plainest list for industry 10 (一般商工業, the mapping screen's combo), the
 -- balance sheet's categories A.., the income statement's D.., each headed by its InputNumber 0 row (the screen's tree root);

@@ -7,9 +7,10 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' needs a project, the test writes what its user sets up first: the project B62 (a project department, KyotsuhiBumon
 ''' 5, with its dates), 仕入高 (611) made a project account of the cost element 材料費 (an element Zairyohi of its own,
 ''' M_ZaiYosoShikibetsu, on a total account 材料費 that 611 totals into: the seed names no cost elements) and, where
-''' figures are read, the project's budget of 50,000 on 611 and its April purchase of 8,800; for the profit-and-loss and
-''' allocation sheets, the line of 611 in their report (WithReportLine) and, for the allocation, the indirect-cost
-''' department B63 with its rate to B62 and its own April purchase; all of it, and what the jobs store, is removed at the end.
+''' figures are read, the project's budget of 50,000 on 611 and its April purchase of 8,800; for the allocation, the
+''' indirect-cost department B63 with its own April purchase and its rate to B62 (the test's own: no screen writes a rate).
+''' The profit-and-loss and allocation sheets print the seed's line of 611 in their cost table (report 1, table 5). All of
+''' it, and what the jobs store, is removed at the end.
 ''' </summary>
 <Collection("Database")>
 Public Class BPjJobTests
@@ -18,7 +19,6 @@ Public Class BPjJobTests
     Private Const SerialNumber As Integer = 99621
     Private Const GokeiNaibuID As Integer = 99621
     Private Const KansetsuhiNaibuID As Integer = 99622
-    Private Const ReportLine As Integer = 611
 
     <Fact>
     Public Sub InputStoresTheNewProjectWithItsDates()
@@ -119,15 +119,15 @@ Public Class BPjJobTests
     End Sub
 
     ''' <summary>The project profit-and-loss sheet (frmZaiPjSonnekiOutput), April printed after the cost calculation: its user's
-    ''' report line (611) shows the project's April purchase in the project's column.</summary>
+    ''' report line (611, in the seed's cost table) shows the project's April purchase in the project's column.</summary>
     <Fact>
     Public Sub SonnekiOutputPrintsTheProjectsPurchaseOnItsLine()
         Dim job As New BMenuJob(Function(f) False)
         Dim reports As String() = Nothing
-        WithProject(True, Sub() WithReportLine(Sub() reports = Printed.Reports("ZaiPjSonnekiOutputEditControl", Sub()
-                                                                                                                  job.Run("mnuPjKeisan", Sub(screen) BMenuJob.Press(screen, 10), behindCheck:=True)
-                                                                                                                  job.Run("mnuPjSonnekiOutput", Sub(screen) PrintApril(screen), behindCheck:=True)
-                                                                                                              End Sub)))
+        WithProject(True, Sub() reports = Printed.Reports("ZaiPjSonnekiOutputEditControl", Sub()
+                                                                                             job.Run("mnuPjKeisan", Sub(screen) BMenuJob.Press(screen, 10), behindCheck:=True)
+                                                                                             job.Run("mnuPjSonnekiOutput", Sub(screen) PrintApril(screen), behindCheck:=True)
+                                                                                         End Sub))
         Assert.Empty(job.Errors)
         Dim text As String = Assert.Single(reports)
         Assert.Matches(" KamokuName: 仕入高", text)
@@ -136,31 +136,33 @@ Public Class BPjJobTests
     End Sub
 
     ''' <summary>The indirect-cost allocation sheet (frmZaiPjHaifugakuOutput), April printed: the April purchase of the
-    ''' indirect-cost department B63, allocated wholly to the project B62 (the rate its user gives), on the report line of 611
+    ''' indirect-cost department B63, allocated wholly to the project B62 (the test's rate), on the seed's line of 611
     ''' under the department's own column and the project's.</summary>
     <Fact>
     Public Sub HaifugakuOutputPrintsTheAllocatedPurchaseOnItsLine()
         Dim job As New BMenuJob(Function(f) False)
         Dim reports As String() = Nothing
-        WithProject(False, Sub() WithReportLine(Sub()
-                                                    Try
-                                                        Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, @p0, 'B63', N'B63間接費', '', '6', '0', '0', '0', 1)", KansetsuhiNaibuID)
-                                                        Db.Exec("INSERT INTO M_ZaiProjectHaifuRitsu (JimushoID, NaibuID, KiKbn, KansetsuhiNaibuID, BumonNaibuID, Tsukisu, HaifuRitsu, HaifuRitsuKessanNashi, HasuFutan, HasuFutanKessanNashi, HaifuKijunGaku, HaifuKijunGakuKessanNashi) VALUES ('0001', 1, '1', @p0, @p1, 1, 1, 1, 0, 0, 0, 0)", KansetsuhiNaibuID, BumonNaibuID)
-                                                        Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 6, @p2, 8800, 1, 8800, 8800)",
-                                                                SerialNumber + 1, New Date(2026, 4, 25), KansetsuhiNaibuID)
-                                                        reports = Printed.Reports("ZaiPjHaifugakuOutputEdit", Sub()
-                                                                                                                  job.Run("mnuPjKeisan", Sub(screen) BMenuJob.Press(screen, 10), behindCheck:=True)
-                                                                                                                  job.Run("mnuPjHaifugakuOutput", Sub(screen) PrintApril(screen), behindCheck:=True)
-                                                                                                              End Sub)
-                                                    Finally
-                                                        Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber + 1)
-                                                        Db.Exec("DELETE FROM M_ZaiProjectHaifuHassei WHERE JimushoID = '0001' AND NaibuID = 1 AND KansetsuhiNaibuID = @p0", KansetsuhiNaibuID)
-                                                        Db.Exec("DELETE FROM M_ZaiProjectHaifuRitsu WHERE JimushoID = '0001' AND NaibuID = 1 AND KansetsuhiNaibuID = @p0", KansetsuhiNaibuID)
-                                                        For Each table As String In {"M_ZaiProjectKamokuZandaka", "M_ZaiBumonKamokuZandaka", "M_CmmZaiKomonsakiBumonInfo"}
-                                                            Db.Exec("DELETE FROM " & table & " WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", KansetsuhiNaibuID)
-                                                        Next
-                                                    End Try
-                                                End Sub))
+        WithProject(False, Sub()
+                               Try
+                                   Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, @p0, 'B63', N'B63間接費', '', '6', '0', '0', '0', 1)", KansetsuhiNaibuID)
+                                   ' The rate is the test's own setup: no screen writes M_ZaiProjectHaifuRitsu (031's year-end transfer,
+                                   ' ZaiTransferLogic.UpdateZaiProjectHaifuRitsu, only carries next year's rates over, and nothing starts it).
+                                   Db.Exec("INSERT INTO M_ZaiProjectHaifuRitsu (JimushoID, NaibuID, KiKbn, KansetsuhiNaibuID, BumonNaibuID, Tsukisu, HaifuRitsu, HaifuRitsuKessanNashi, HasuFutan, HasuFutanKessanNashi, HaifuKijunGaku, HaifuKijunGakuKessanNashi) VALUES ('0001', 1, '1', @p0, @p1, 1, 1, 1, 0, 0, 0, 0)", KansetsuhiNaibuID, BumonNaibuID)
+                                   Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 6, @p2, 8800, 1, 8800, 8800)",
+                                           SerialNumber + 1, New Date(2026, 4, 25), KansetsuhiNaibuID)
+                                   reports = Printed.Reports("ZaiPjHaifugakuOutputEdit", Sub()
+                                                                                             job.Run("mnuPjKeisan", Sub(screen) BMenuJob.Press(screen, 10), behindCheck:=True)
+                                                                                             job.Run("mnuPjHaifugakuOutput", Sub(screen) PrintApril(screen), behindCheck:=True)
+                                                                                         End Sub)
+                               Finally
+                                   Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber + 1)
+                                   Db.Exec("DELETE FROM M_ZaiProjectHaifuHassei WHERE JimushoID = '0001' AND NaibuID = 1 AND KansetsuhiNaibuID = @p0", KansetsuhiNaibuID)
+                                   Db.Exec("DELETE FROM M_ZaiProjectHaifuRitsu WHERE JimushoID = '0001' AND NaibuID = 1 AND KansetsuhiNaibuID = @p0", KansetsuhiNaibuID)
+                                   For Each table As String In {"M_ZaiProjectKamokuZandaka", "M_ZaiBumonKamokuZandaka", "M_CmmZaiKomonsakiBumonInfo"}
+                                       Db.Exec("DELETE FROM " & table & " WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", KansetsuhiNaibuID)
+                                   Next
+                               End Try
+                           End Sub)
         Assert.Empty(job.Errors)
         Dim text As String = Assert.Single(reports)
         Assert.Matches(" PjCode1: B63", text)
@@ -320,19 +322,6 @@ Public Class BPjJobTests
             Db.Exec("UPDATE M_ZaiKanjoKamoku SET ProjectShiyoKbn = 0, YosoKbn = @p0, ShukeisakiNaibuID = @p1 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 6", yoso, shukeisaki)
             Db.Exec("DELETE FROM M_ZaiGokeiKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND GokeiNaibuID = @p0", GokeiNaibuID)
             Db.Exec("DELETE FROM M_ZaiYosoShikibetsu WHERE JimushoID = '0001' AND NaibuID = 1 AND YosoShikibetsuID = 'Zairyohi' AND YosoKbn = 'Z9'")
-        End Try
-    End Sub
-
-    ''' <summary>Writes the line its user sets up in the project statements' cost table (report 1, table 5, which both the
-    ''' profit-and-loss and the allocation sheet print): a line of the account 611, runs the body, removes it.</summary>
-    Private Shared Sub WithReportLine(body As Action)
-        Try
-            Db.Exec("INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID) VALUES ('0001', 1, 1, 5, @p0, 0, '0', 'P', '0', '0', '0', '0', '0', '0', 1, '0', 0, 0, 0, 1)", ReportLine)
-            Db.Exec("INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID) VALUES ('0001', 1, 1, 5, @p0, '1', '0', 6, 611, '611', 1)", ReportLine)
-            body()
-        Finally
-            Db.Exec("DELETE FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 1 AND HyoKbn = 5 AND GyoRenban = @p0", ReportLine)
-            Db.Exec("DELETE FROM M_ZaiChohyoOrder WHERE JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 1 AND HyoKbn = 5 AND Renban = @p0", ReportLine)
         End Try
     End Sub
 

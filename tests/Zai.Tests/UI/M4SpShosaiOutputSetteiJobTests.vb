@@ -100,7 +100,7 @@ Public Class M4SpShosaiOutputSetteiJobTests
             End Using
         End Try
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
-        Assert.Equal("1.貸借対照表(資産の部)|2.貸借対照表(負債・純資産の部)|3.損益計算書", tabs)
+        Assert.Equal("1.貸借対照表(資産の部)|2.貸借対照表(負債・純資産の部)|3.損益計算書|4.販管費の内訳|5.製造原価報告書", tabs)
         Assert.Equal("仕入高 611 741", shown)
     End Sub
 
