@@ -295,6 +295,10 @@ INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, 
 INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, LastUpdateTime) VALUES (N'KaYosanKanri', N'ZaiKaYosanKanriOutputEditControl', N'予算管理表', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, LastUpdateTime) VALUES (N'KaYosanKanriForm', N'ZaiKaYosanKanriFormOutputEditControl', N'予算管理表(フォーム)', N'zai01', N'2026-04-01');
 
+-- fixed guide texts of the screens (the guide panel shows the row of its screen's FormID; GuideID = FormID)
+INSERT INTO M_FwkFixGuide (GuideID, GuideInfo, FormID, LastUpdateUserID, LastUpdateTime) VALUES (N'frmZaiKsOutput', N'決算書を出力します。出力する帳表、出力の種類、金額単位を選んでください。', N'frmZaiKsOutput', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkFixGuide (GuideID, GuideInfo, FormID, LastUpdateUserID, LastUpdateTime) VALUES (N'frmZaiKsHikakuOutput', N'比較決算書を出力します。出力する帳表、出力の種類、金額単位を選んでください。', N'frmZaiKsHikakuOutput', N'zai01', N'2026-04-01');
+
 -- output style of the client (the output screens read row 0; every setting at its default, NULL read as 0/''; the trial
 -- balance's line spacing '0' 自動 as its style screen writes it, 058 frmZaiFw2ShisanhyoYoshikiSettei.4.vb:458-461, since
 -- 063 ZaiGtHokokushikiShisanhyoOutputEdit sizes its lines by that value); the budget control table on plain paper ('0' 白紙,
@@ -1553,6 +1557,12 @@ INSERT INTO M_ZaiEtaxKanjoKamokuMappingGenpon (JimushoID, NaibuID, KamokuTaikeiI
 -- its 設定 button per report: 1 the statements and 5 the trial balance, laid out above
 INSERT INTO M_ZaiChohyoName (JimushoID, ChohyoNumber, ChohyoName, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'決算書', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiChohyoName (JimushoID, ChohyoNumber, ChohyoName, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 5, N'試算表', N'zai01', N'2026-04-01');
+-- and the reports whose number the code fixes: 10 営業収支表 (046 ZaiGtEigyoShushihyoOutputCreateLogic, printed from 038's
+-- trial balance screen), 12 限界利益推移表 (026 ZaiKbGokiHikakuGenkaiRiekiOutputCreateLogic, 024
+-- SelectInfoFw2VChohyoOrderExGenkaiRieki for the monthly one), 14 部門別業績評価表 (087 ZaiBmGyosekiHyokaOutputCreateLogic)
+INSERT INTO M_ZaiChohyoName (JimushoID, ChohyoNumber, ChohyoName, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 10, N'営業収支表', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiChohyoName (JimushoID, ChohyoNumber, ChohyoName, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 12, N'限界利益推移表', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiChohyoName (JimushoID, ChohyoNumber, ChohyoName, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 14, N'部門別業績評価表', N'zai01', N'2026-04-01');
 -- The sign each account and total account carries into its total (TotalSeifuKbn / SeifuKbn): the code reads 'P' (plus) or
 -- 'M' (minus), as the detailed-output settings write it (019 frmZaiSpShosaiSettei.3.vb:186); the seeded ones all add.
 UPDATE M_ZaiKanjoKamoku SET TotalSeifuKbn = N'P' WHERE JimushoID = N'0001' AND NaibuID = 1;

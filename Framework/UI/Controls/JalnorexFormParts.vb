@@ -224,6 +224,24 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         ''' <summary>固定ガイドの対象外とするコントロール名</summary>
         Public Property FixGuideExclusionControlNames As New List(Of String)()
 
+        Private m_Form As FormBase
+
+        ''' <summary>画面のロード時に、画面IDの固定ガイド文(M_FwkFixGuide の GuideID = FormID の行)があれば表示します</summary>
+        Protected Overrides Sub OnParentChanged(e As EventArgs)
+            MyBase.OnParentChanged(e)
+            Dim f As FormBase = TryCast(Me.FindForm(), FormBase)
+            If f Is Nothing OrElse f Is m_Form Then Return
+            If m_Form IsNot Nothing Then RemoveHandler m_Form.Load, AddressOf Form_Load
+            m_Form = f
+            AddHandler f.Load, AddressOf Form_Load
+        End Sub
+
+        Private Sub Form_Load(sender As Object, e As EventArgs)
+            If m_Form.UserContext Is Nothing Then Return
+            Dim guide As String = New ServiceGateway.FwkFixGuideLogicGW().GetGuideData(m_Form.UserContext, m_Form.FormID).GetGuideinfo(m_Form.FormID)
+            If guide <> "" Then FixGuideString = guide
+        End Sub
+
         ''' <summary>確認ボタン領域を空けて表示するか</summary>
         Public Property UseConfirmArea As Boolean
             Get

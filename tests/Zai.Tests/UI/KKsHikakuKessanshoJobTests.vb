@@ -25,6 +25,7 @@ Public Class KKsHikakuKessanshoJobTests
         Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
         Directory.CreateDirectory(dir)
         Dim before As String() = Directory.GetFiles(dir, "ZaiKsKessanshoOutputEdit-*")
+        Dim guide As String = Nothing
         Dim job As New BMenuJob(Function(f)
                                     If f.Name = "frmZaiKsInputShiji" Then
                                         DirectCast(f.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 3
@@ -32,6 +33,7 @@ Public Class KKsHikakuKessanshoJobTests
                                         Return True
                                     End If
                                     If f.Name = "frmZaiKsHikakuOutput" Then
+                                        guide = f.Controls.Find("JalnorexFixGuide1", True).Single().Controls(0).Text
                                         DirectCast(f.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
                                         DirectCast(f.Controls.Find("optHyoshi1", True).Single(), RadioButton).Checked = True
                                         BMenuJob.Press(f, 9)
@@ -69,6 +71,7 @@ Public Class KKsHikakuKessanshoJobTests
         End Using
         Assert.Empty(job.Errors)
         Assert.DoesNotContain(job.Messages, Function(m) m.Contains("エラー"))
+        Assert.Equal("比較決算書を出力します。出力する帳表、出力の種類、金額単位を選んでください。", guide)
         Dim printed As String() = Directory.GetFiles(dir, "ZaiKsKessanshoOutputEdit-*").Except(before).ToArray()
         Assert.True(printed.Length = 1, "F9 printed " & printed.Length & " files")
         Dim text As String = File.ReadAllText(printed(0))

@@ -23,6 +23,7 @@ Public Class M2KsKessanshoJobTests
         Dim before As String() = Directory.GetFiles(dir, "ZaiKsKessanshoOutputEdit-*")
         Dim output As Boolean = False
         Dim closed As Boolean = False
+        Dim guide As String = Nothing
         Dim job As New BMenuJob(Function(f)
                                     If f.Name = "frmZaiKsInputShiji" Then
                                         DirectCast(f.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 3
@@ -31,6 +32,7 @@ Public Class M2KsKessanshoJobTests
                                     End If
                                     If f.Name = "frmZaiKsOutput" Then
                                         output = True
+                                        guide = f.Controls.Find("JalnorexFixGuide1", True).Single().Controls(0).Text
                                         BMenuJob.Press(f, 9)
                                         f.Close()
                                         Return True
@@ -58,6 +60,7 @@ Public Class M2KsKessanshoJobTests
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
         Assert.DoesNotContain(job.Messages, Function(m) m.Contains("エラー"))
         Assert.True(output, "F9 opened no output dialog")
+        Assert.Equal("決算書を出力します。出力する帳表、出力の種類、金額単位を選んでください。", guide)
         Assert.True(closed, "F12 left the screen open")
         Dim printed As String() = Directory.GetFiles(dir, "ZaiKsKessanshoOutputEdit-*").Except(before).ToArray()
         Assert.True(printed.Length = 1, "F9 printed " & printed.Length & " files")

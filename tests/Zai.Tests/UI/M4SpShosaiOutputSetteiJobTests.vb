@@ -5,7 +5,8 @@ Imports Jalnorex.Ixvorio.Framework.UI
 
 ''' <summary>
 ''' The detailed-output settings job of 019 (mnuSpShosaiOutputSetteiInput, frmZaiSpShosaiOutputSetteiInput): opened by
-''' its menu button it lists the office's reports (決算書, 試算表) with their 設定 buttons; the manufacturing-cost statement
+''' its menu button it lists the office's reports (決算書, 試算表, and those whose number the code fixes: 営業収支表, 限界利益推移表,
+''' 部門別業績評価表) with their 設定 buttons; the manufacturing-cost statement
 ''' title typed and the minus-sign option chosen, F10 (to 確認) and 確認 save them, and the screen opened again shows them.
 ''' The two stored values are put back at the end.
 ''' </summary>
@@ -24,7 +25,7 @@ Public Class M4SpShosaiOutputSetteiJobTests
                 Dim job As New BMenuJob(Function(f) False)
                 job.Run("mnuSpShosaiOutputSetteiInput", Sub(screen)
                                                            Dim sheet As Sheet = DirectCast(screen.Controls.Find("shtChohyoBetuSetteiInfo", True).Single(), Sheet)
-                                                           listed = sheet(1, 0).Text & "|" & sheet(1, 1).Text
+                                                           listed = String.Join("|", Enumerable.Range(0, 6).Select(Function(r) sheet(1, r).Text))
                                                            DirectCast(screen.Controls.Find("txtShosaiSeizogenkaHyodai", True).Single(), JalnorexTextEditor).Text = "M4製造原価報告書"
                                                            DirectCast(screen.Controls.Find("optShosaiFugoKbn0", True).Single(), RadioButton).Checked = True
                                                            BMenuJob.Press(screen, 10)
@@ -44,7 +45,7 @@ Public Class M4SpShosaiOutputSetteiJobTests
             Assert.NotEqual("0", before(1).ToString())
         End Using
         Assert.True(errors.Count = 0, String.Join(Environment.NewLine, errors))
-        Assert.Equal("決算書|試算表", listed)
+        Assert.Equal("決算書|試算表|営業収支表|限界利益推移表|部門別業績評価表|", listed)
         Assert.Equal("btnBaseAffirmation", focused)
         Assert.Equal("M4製造原価報告書", shown)
         Assert.True(minusShown, "the minus-sign option is not shown chosen")
