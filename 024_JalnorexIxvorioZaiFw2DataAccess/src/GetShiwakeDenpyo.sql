@@ -14,7 +14,10 @@
 -- Columns: the voucher's own columns, and the codes and names the screens put into a row they build themselves (083
 --   frmZaiSwZaimu2InputBase.11.vb GetInputAreaTannitsuDenpyo): account/sub-account display names (HyojiName) and codes,
 --   department codes, tax category names (M_ZaiKazeiKbn.ShiwakeKazeiName, as the â€ãÊ box's
---   GetKazeiKbnName gives them), confirmation mark name, sticky note (M_ZaiFusen, FusenDeleteKbn when it has no colour), and the
+--   GetKazeiKbnName gives them), input kind names (M_ZaiKbnNameInfo KbnNameID 1, KbnNameItemName3, as the ì¸óÕ box's
+--   label), tax rate names (M_ZaiZeiritsu.ZeiritsuName in force on the voucher's date, shortened as the ê≈ó¶ box's
+--   label shows it; none for rate kind 0), invoice kind names (M_ZaiSeikyuKbnInfo.HyojiName in force on the
+--   voucher's date, as the êøãÅ box's label), confirmation mark name, sticky note (M_ZaiFusen, FusenDeleteKbn when it has no colour), and the
 --   marks shown for deleted (çÌ) and settlement (åà, KessanKbn 1 or 2) vouchers; TanitsuUIKanriID, the row key, is the
 --   voucher's SerialNumber. Columns whose source no code shows are left out (NULL).
 -- ShohizeiTorihikiKbn, ShohizeiKingaku: the tax mark and amount the journal screen's list shows, as the screen puts them into
@@ -47,6 +50,9 @@ SELECT T.SerialNumber AS TanitsuUIKanriID,
        T.KariKazeiKbn,
        T.KariSeikyuKbn,
        KariC.ShiwakeKazeiName AS KariKazeiKbnName,
+       KariI.KbnNameItemName3 AS KariInputKbnName,
+       REPLACE(REPLACE(KariZ.ZeiritsuName, '0%', '%'), '.0%', '%') AS KariZeiritsuKbnName,
+       KariS.HyojiName AS KariSeikyuKbnName,
        KariK.HyojiName AS KariKamokuName,
        KariH.HyojiName AS KariHojoName,
        T.KariHasseigaku,
@@ -63,6 +69,9 @@ SELECT T.SerialNumber AS TanitsuUIKanriID,
        T.KashiKazeiKbn,
        T.KashiSeikyuKbn,
        KashiC.ShiwakeKazeiName AS KashiKazeiKbnName,
+       KashiI.KbnNameItemName3 AS KashiInputKbnName,
+       REPLACE(REPLACE(KashiZ.ZeiritsuName, '0%', '%'), '.0%', '%') AS KashiZeiritsuKbnName,
+       KashiS.HyojiName AS KashiSeikyuKbnName,
        KashiK.HyojiName AS KashiKamokuName,
        KashiH.HyojiName AS KashiHojoName,
        T.KashiHasseigaku,
@@ -101,6 +110,16 @@ SELECT T.SerialNumber AS TanitsuUIKanriID,
   LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS KashiB ON KashiB.JimushoID = T.JimushoID AND KashiB.NaibuID = T.NaibuID AND KashiB.BumonNaibuID = T.KashiBumonNaibuID
   LEFT JOIN M_ZaiKazeiKbn AS KariC ON KariC.JimushoID = T.JimushoID AND KariC.NaibuID = T.NaibuID AND KariC.KazeiKbn = T.KariKazeiKbn
   LEFT JOIN M_ZaiKazeiKbn AS KashiC ON KashiC.JimushoID = T.JimushoID AND KashiC.NaibuID = T.NaibuID AND KashiC.KazeiKbn = T.KashiKazeiKbn
+  LEFT JOIN M_ZaiKbnNameInfo AS KariI ON KariI.JimushoID = T.JimushoID AND KariI.KbnNameID = 1 AND KariI.KbnNameItemID = T.KariInputKbn
+  LEFT JOIN M_ZaiKbnNameInfo AS KashiI ON KashiI.JimushoID = T.JimushoID AND KashiI.KbnNameID = 1 AND KashiI.KbnNameItemID = T.KashiInputKbn
+  LEFT JOIN M_ZaiZeiritsu AS KariZ ON KariZ.JimushoID = T.JimushoID AND KariZ.ZeiritsuKbn = T.KariZeiritsuKbn AND T.KariZeiritsuKbn <> '0'
+   AND CAST(T.DenpyoDate AS datetime) BETWEEN KariZ.ZeiritsuTekiyoKikanFrom AND KariZ.ZeiritsuTekiyoKikanTo
+  LEFT JOIN M_ZaiZeiritsu AS KashiZ ON KashiZ.JimushoID = T.JimushoID AND KashiZ.ZeiritsuKbn = T.KashiZeiritsuKbn AND T.KashiZeiritsuKbn <> '0'
+   AND CAST(T.DenpyoDate AS datetime) BETWEEN KashiZ.ZeiritsuTekiyoKikanFrom AND KashiZ.ZeiritsuTekiyoKikanTo
+  LEFT JOIN M_ZaiSeikyuKbnInfo AS KariS ON KariS.JimushoID = T.JimushoID AND KariS.SeikyuKbn = T.KariSeikyuKbn
+   AND CAST(T.DenpyoDate AS datetime) BETWEEN KariS.FromDate AND KariS.ToDate
+  LEFT JOIN M_ZaiSeikyuKbnInfo AS KashiS ON KashiS.JimushoID = T.JimushoID AND KashiS.SeikyuKbn = T.KashiSeikyuKbn
+   AND CAST(T.DenpyoDate AS datetime) BETWEEN KashiS.FromDate AND KashiS.ToDate
   LEFT JOIN M_ZaiKakuninMark AS KM ON KM.JimushoID = T.JimushoID AND KM.NaibuID = T.NaibuID AND KM.KakuninMarkNaibuID = T.KakuninMarkNaibuID
   LEFT JOIN M_ZaiFusen AS F ON F.JimushoID = T.JimushoID AND F.NaibuID = T.NaibuID AND F.SerialNumber = T.SerialNumber
  WHERE T.JimushoID = @JimushoID

@@ -28,12 +28,13 @@ Public Class J02SwJobTests
     ''' 02-31: with April chosen on the month selector, a voucher typed key by key where the focus goes, Enter to go on (No. 77, 4/10, 普通預金 131 to
     ''' 売上高 511, 120,000 at the credit side's 10% outside tax) shows its tax 12,000; 確認 (F10) puts it into the list above
     ''' (No., accounts, amount and tax), and 伝票番号 (F11) with its number typed in its dialog brings it back into the input area. Closing the
-    ''' screen (F12) saves it with its tax and leaves no client lock; on the screen pressed open again, 確認 with no voucher
+    ''' screen (F12) saves it with its tax and leaves no client lock; the screen pressed open again lists it as before (with its
+    ''' input kind, rate, tax category and invoice kind names), 確認 there with no voucher
     ''' typed says what is missing, and 伝票番号 with the number brings the saved voucher back.
     ''' </summary>
     <Fact>
     Public Sub AVoucherTypedIsListedFoundAndSavedWithItsTax()
-        Dim typedTax As String = Nothing, listed As String = Nothing, found As String = Nothing, foundSaved As String = Nothing, typedInto As String = Nothing
+        Dim typedTax As String = Nothing, listed As String = Nothing, found As String = Nothing, foundSaved As String = Nothing, typedInto As String = Nothing, relisted As String = Nothing
         Dim dialogFocus As New List(Of String)()
         Dim saved As New List(Of String)()
         Dim locksLeft As Integer
@@ -53,23 +54,29 @@ Public Class J02SwJobTests
                                              If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then
                                                  ClickMonth(screen.Controls.Find("Button1", True).Single())
                                              End If
-                                             ' No., month, day, the internal-transaction box, the debit account and its four tax fields,
-                                             ' the credit account and its four, the amount: each typed where the focus is, Enter to go on.
-                                             typedInto = Keyboard(screen, "77~4~10~~131~~~~~511~~~~~120000~")
+                                             ' No., month, day, the debit account and its four tax fields, the credit account and its four, the
+                                             ' amount: each typed where the focus is, Enter to go on (the internal-transaction box is passed over).
+                                             typedInto = Keyboard(screen, "77~4~10~131~~~~~511~~~~~120000~")
                                              typedTax = screen.Controls.Find("txtShohizeigaku", True).Single().Text
                                              BMenuJob.Press(screen, 10)
-                                             Dim list = DirectCast(screen.Controls.Find("dgdShiwakeDenpyo", True).Single(), GrapeCity.Win.ElTabelle.MultiRowSheet)
-                                             For r As Integer = 0 To list.MaxMRows - 1
-                                                 If list(r, 4, 0).Text = "77" Then
-                                                     listed = String.Join(" ", list(r, 7, 0).Text, list(r, 12, 0).Text, list(r, 16, 0).Text, list(r, 17, 2).Text, list(r, 14, 2).Text)
-                                                 End If
-                                             Next
+                                             ' The list's row of No. 77: accounts, amount, tax, and its third line's names and kinds (課区,
+                                             ' 請求 and its name of the debit side; 入力, 税率, 課区, 請求 and its name of the credit side).
+                                             Dim listedRow = Function(f As Form)
+                                                                 Dim list = DirectCast(f.Controls.Find("dgdShiwakeDenpyo", True).Single(), GrapeCity.Win.ElTabelle.MultiRowSheet)
+                                                                 For r As Integer = 0 To list.MaxMRows - 1
+                                                                     If list(r, 4, 0).Text = "77" Then Return String.Join(" ", {list(r, 7, 0).Text, list(r, 12, 0).Text, list(r, 16, 0).Text, list(r, 17, 2).Text}.
+                                                                         Concat(Enumerable.Range(9, 8).Select(Function(c) list(r, c, 2).Text)))
+                                                                 Next
+                                                                 Return Nothing
+                                                             End Function
+                                             listed = listedRow(screen)
                                              Dim inputArea = Function(f As Form) String.Join(" ", {"txtDenpyoNumber", "uclKariKamokuCode", "uclKashiKamokuCode", "txtKingaku", "txtShohizeigaku"}.
                                                                                                Select(Function(n) f.Controls.Find(n, True).Single().Text))
                                              BMenuJob.Press(screen, 11)
                                              found = inputArea(screen)
                                              BMenuJob.Press(screen, 12)
                                              Dim again As Form = job.Open("mnuSwShiwakeInput")
+                                             relisted = listedRow(again)
                                              BMenuJob.Press(again, 10)
                                              BMenuJob.Press(again, 11)
                                              foundSaved = inputArea(again)
@@ -94,7 +101,8 @@ Public Class J02SwJobTests
         Assert.Equal("txtDenpyoNumber txtDenpyoDateMonth txtDenpyoDateDay uclKariKamokuCode uclKashiKamokuCode txtKingaku", typedInto)
         Assert.Equal({"txtDenpyoNumber", "txtDenpyoNumber"}, dialogFocus)
         Assert.Equal("12,000", typedTax)
-        Assert.Equal("131 511 120,000 12,000 課税売上", listed)
+        Assert.Equal("131 511 120,000 12,000 対象外 2 対象外 税抜 10% 課税売上 2 対象外", listed)
+        Assert.Equal(listed, relisted)
         Assert.Equal("77 131 511 120,000 12,000", found)
         Assert.Contains(job.Messages, Function(m) m.Contains("伝票番号を入力してください。"))
         Assert.Equal("77 131 511 120,000 12,000", foundSaved)
