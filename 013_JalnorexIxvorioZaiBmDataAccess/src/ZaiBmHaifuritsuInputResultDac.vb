@@ -24,8 +24,8 @@ Public Class ZaiBmHaifuritsuInputResultDac
 
         '[FW]共通部門情報
         resultData.BumonInfo = DirectCast(New CmmZaiKomonsakiBumonInfoDac().SelectInfo(jimushoID, naibuID, Nothing, Nothing, 0), CmmZaiKomonsakiBumonInfoData)
-        '[FW]勘定科目
-        resultData.KanjoKamoku = DirectCast(New ZaiKanjoKamokuDac().SelectInfo(jimushoID, naibuID, Nothing, Nothing, 0), ZaiKanjoKamokuData)
+        '[FW2]勘定科目（使用中で部門を使う科目）
+        resultData.KanjoKamoku = New ZaiFw2KanjoKamokuDac().SelectInfo(jimushoID, naibuID, "1", True)
         '[FW]配賦基準
         resultData.HaifuKijun = DirectCast(New ZaiHaifuKijunDac().SelectInfo(jimushoID, naibuID, Nothing, Nothing, 0), ZaiHaifuKijunData)
         '[FW]部門配賦率

@@ -61,11 +61,12 @@ Public Class BBmHaifuritsuInputJobTests
 
     ''' <summary>
     ''' The common-cost department's code typed, 終了 (F12) at once closes the screen without an error, saving the
-    ''' accounts' bases as listed (the sheet's cursor starts on the basis column, not on the account code).
+    ''' accounts' bases as listed (the sheet's cursor starts on the basis column, not on the account code). The sheet lists
+    ''' the accounts in use for departments (支払手数料, not 現金), so no basis is saved for an account not found (-1).
     ''' </summary>
     <Fact>
     Public Sub EndRightAfterTheCodeClosesAndSaves()
-        Dim closed As Boolean, saved As Object = Nothing
+        Dim closed As Boolean, saved As Object = Nothing, listed As String = Nothing, unknown As Object = Nothing
         Dim job As New BMenuJob(Function(f) False)
         ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}},
             Sub()
@@ -75,10 +76,13 @@ Public Class BBmHaifuritsuInputJobTests
                                                         Dim code As Control = screen.Controls.Find("uclBumonCode", True).Single()
                                                         J02SwJobTests.TypeInto(code, "K35")
                                                         PMsPage01JobTests.Validated(code)
+                                                        Dim sheet = DirectCast(screen.Controls.Find("shtBumonHaifuritsu", True).Single(), JalnorexSheetEx)
+                                                        listed = String.Join(",", Enumerable.Range(0, sheet.MaxRows).Select(Function(r) sheet(0, r).Text))
                                                         BMenuJob.Press(screen, 12)
                                                         closed = screen.IsDisposed OrElse Not screen.Visible
                                                     End Sub)
                     saved = Db.Scalar("SELECT HaifuKijunCode FROM M_ZaiHaifuKijun WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0 AND KamokuNaibuID = 7", Kyotsuhi)
+                    unknown = Db.Scalar("SELECT COUNT(*) FROM M_ZaiHaifuKijun WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0 AND KamokuNaibuID = -1", Kyotsuhi)
                 Finally
                     Db.Exec("DELETE FROM M_ZaiHaifuKijun WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", Kyotsuhi)
                     Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", Kyotsuhi)
@@ -87,7 +91,10 @@ Public Class BBmHaifuritsuInputJobTests
         Assert.Empty(job.Errors)
         Assert.DoesNotContain(job.Messages, Function(m) m.Contains("エラー"))
         Assert.True(closed)
+        Assert.Contains("741", listed.Split(","c))
+        Assert.DoesNotContain("111", listed.Split(","c))
         Assert.Equal("0", CStr(saved))
+        Assert.Equal(0, CInt(unknown))
     End Sub
 
 End Class

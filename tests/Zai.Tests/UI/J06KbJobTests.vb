@@ -119,13 +119,28 @@ Public Class J06KbJobTests
     ''' <summary>
     ''' 06-41 経営分析資料 (its cover, named in the output style, then its survey 営業内容調べ with April's sales, 110 thousand,
     ''' in its first line) and 06-42 決算書項目内容 (the voucher's 110,000 under the total accounts 流動資産 and 経常損益, which
-    ''' 普通預金 and 売上高 total into): April typed, PDF chosen, F9 prints the reports the list offers.
+    ''' 普通預金 and 売上高 total into; with April's purchases of goods 30,000 from the deposit and of a building 50,000 on
+    ''' account, 30,000 under 棚卸資産 and 50,000 under 固定資産 and 有形固定資産): April typed, PDF chosen, F9 prints the
+    ''' reports the list offers.
     ''' </summary>
     <Theory>
-    <InlineData("mnuKbKeieiBunsekiOutput", "ZaiKbKeieiBunsekiOutputEdit", "uclFromOutputMonth uclToOutputMonth", "Title: 経営分析資料|Form ZaiKbEigyoNaiyoShirabeOutputEdit|Kingaku(1):                 110")>
-    <InlineData("mnuKbKessanKomokuOutput", "ZaiKbKessanKomokuOutputEdit", "uclOutputMonth", "KomonsakiName: サンプル商事株式会社|TaiKingaku(1):             110,000|SonKingaku(6):             110,000")>
-    Public Sub AnalysisReportIsListedAndPrinted(menuID As String, reportClass As String, months As String, printed As String)
-        Dim result = J02GtOutputJobTests.Print(menuID, reportClass, months)
+    <InlineData("mnuKbKeieiBunsekiOutput", "ZaiKbKeieiBunsekiOutputEdit", "uclFromOutputMonth uclToOutputMonth", False, "Title: 経営分析資料|Form ZaiKbEigyoNaiyoShirabeOutputEdit|Kingaku(1):                 110")>
+    <InlineData("mnuKbKessanKomokuOutput", "ZaiKbKessanKomokuOutputEdit", "uclOutputMonth", True, "KomonsakiName: サンプル商事株式会社|TaiKingaku(1):             110,000|SonKingaku(6):             110,000|TaiKingaku(5):              30,000|TaiKingaku(6):              50,000|TaiKingaku(7):              50,000")>
+    Public Sub AnalysisReportIsListedAndPrinted(menuID As String, reportClass As String, months As String, purchases As Boolean, printed As String)
+        Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
+        Try
+            If purchases Then
+                For Each line In {New With {.Serial = 99421, .Kari = 21, .Kashi = 2, .Kingaku = 30000}, New With {.Serial = 99422, .Kari = 24, .Kashi = 4, .Kingaku = 50000}}
+                    Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, InputSortNumber, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
+                            "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
+                            "VALUES ('0001', 1, @p0, 0, '0', 1, 942, @p1, @p2, 0, @p4, @p4, '0', '0', 0, '2', @p3, 0, @p4, @p4, '0', '0', 0, '2', @p4, 0, 1)",
+                            line.Serial, New Date(2026, 4, 12), line.Kari, line.Kashi, line.Kingaku)
+                Next
+            End If
+            result = J02GtOutputJobTests.Print(menuID, reportClass, months)
+        Finally
+            Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (99421, 99422)")
+        End Try
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
         Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
         For Each part As String In printed.Split("|"c)
