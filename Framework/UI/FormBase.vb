@@ -290,6 +290,36 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         <Browsable(False)>
         Public ReadOnly Property IsClosed As Boolean
 
+        ''' <summary>Whether the screen (or a window it owns, as its progress window) held the focus when a modal window disabled it</summary>
+        Private m_FocusedWhenDisabled As Boolean
+
+        ''' <summary>
+        ''' Mono disables the open forms while a modal window is shown and enables them again as it closes, but gives the focus
+        ''' back to no control (it activates the owner only through a window manager), so the screen's keys (F12 ...) reached
+        ''' nothing until a click. The screen that held the focus (itself or a window it owns, as its progress window, which keeps
+        ''' the focus when hidden) gives it to its active control once the modal window is gone,
+        ''' as Windows does on activation; a screen closed, hidden or disabled by then, or a focus taken meanwhile, is left.
+        ''' </summary>
+        Protected Overrides Sub OnEnabledChanged(e As EventArgs)
+            If Not Me.Enabled Then
+                m_FocusedWhenDisabled = Me.ContainsFocus OrElse Me.OwnedForms.Any(Function(f) f.ContainsFocus)
+            ElseIf m_FocusedWhenDisabled Then
+                m_FocusedWhenDisabled = False
+                If Me.IsHandleCreated Then Me.BeginInvoke(New MethodInvoker(AddressOf FocusActiveControl))
+            End If
+            MyBase.OnEnabledChanged(e)
+        End Sub
+
+        Private Sub FocusActiveControl()
+            If Me.IsDisposed OrElse Me.Disposing OrElse Me.IsClosed OrElse Not Me.Visible OrElse Not Me.Enabled Then Return
+            If Application.OpenForms.Cast(Of Form)().Any(Function(f) f.Visible AndAlso f.ContainsFocus) Then Return
+            Dim target As Control = Me.ActiveControl
+            While TypeOf target Is ContainerControl AndAlso DirectCast(target, ContainerControl).ActiveControl IsNot Nothing
+                target = DirectCast(target, ContainerControl).ActiveControl
+            End While
+            If target IsNot Nothing AndAlso target.CanFocus Then target.Focus()
+        End Sub
+
         Protected Overrides Sub OnFormClosed(e As FormClosedEventArgs)
             _IsClosed = True
             MyBase.OnFormClosed(e)

@@ -146,6 +146,8 @@ Public Class MenuJobTests
             Dim result As String = Nothing
             Dim done As New ManualResetEventSlim()
             invoker.BeginInvoke(New MethodInvoker(Sub()
+                                                      ' A timeout names the boxes of this case only, not those closed in earlier cases
+                                                      messages.Clear()
                                                       Try
                                                           result = work()
                                                       Catch ex As Exception

@@ -8,7 +8,8 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' The accounting-data extraction jobs of 019. The menu's start gives the office its default extraction title
 ''' (ZaiFwMenuLogic.SetKaikeiDataChushutsuDefaultData: 残高出力用, file 抽出１, eight detail items).
 ''' mnuSpKaikeiDataChushutsu (frmZaiSpKaikeiDataChushutsu): the title is added to the chosen list, month April, F10
-''' answered Yes, and the folder dialog OK on the office's export folder (M_FwkFolderSetting ExportFolderPath, set
+''' answered Yes, its folder dialog cancelled, then F10 typed on the keyboard (the screen has the focus again), answered Yes,
+''' and the folder dialog OK on the office's export folder (M_FwkFolderSetting ExportFolderPath, set
 ''' by the test to a temp folder): the file is written there with the seeded client's name and accounts.
 ''' mnuSpKaikeiDataHyodaiInput (frmZaiSpKaikeiDataHyodaiInput): SF8 on the second line copies the title above;
 ''' closing the screen saves it: the copy and its detail items are read back. Rows and folders are removed at the end.
@@ -22,7 +23,15 @@ Public Class BSpKaikeiDataJobTests
     Public Sub F10WritesTheTitlesFileIntoTheChosenFolder()
         Dim folder As String = Path.Combine(Path.GetTempPath(), "bkaikei" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
-        Dim job As New BMenuJob(Function(f) False)
+        ' The folder dialog of the first F10 is cancelled (a dialog of the screen's own, not the framework's): the screen keeps
+        ' the focus, so F10 typed on the keyboard reaches it again and the second dialog is answered OK.
+        Dim cancelled As Boolean = False
+        Dim job As New BMenuJob(Function(f)
+                                    If cancelled OrElse TypeOf f Is FormBase OrElse f.GetType().Name = "MessageBoxForm" Then Return False
+                                    cancelled = True
+                                    f.Close()
+                                    Return True
+                                End Function)
         Dim written As String() = Nothing
         Using con As SqlConnection = Connection.Create("Pap05DB")
             con.Open()
@@ -34,6 +43,7 @@ Public Class BSpKaikeiDataJobTests
                                                         DirectCast(screen.Controls.Find("btnTsuika", True).Single(), Button).PerformClick()
                                                         DirectCast(screen.Controls.Find("uclExportMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
                                                         BMenuJob.Press(screen, 10)
+                                                        U2AcrossScreensTests.KeyToFocused(screen, Keys.F10)
                                                     End Sub)
                 Dim file As String = Path.Combine(folder, "1001", "抽出１.CSV")
                 If IO.File.Exists(file) Then written = IO.File.ReadAllLines(file, Text.Encoding.GetEncoding("shift_jis"))
@@ -44,6 +54,7 @@ Public Class BSpKaikeiDataJobTests
             End Try
         End Using
         Assert.Empty(job.Errors)
+        Assert.True(cancelled)
         Assert.NotNull(written)
         Assert.Equal("""サンプル商事株式会社""", written(0))
         Assert.Contains("""現金"",111,"""",0,""P"",""B"",4321,0,4321,4321,0,0,4321,4321", written)

@@ -8,40 +8,30 @@ Namespace UI
     ''' <summary>
     ''' The journal verify screen (mnuSwVerify, frmZaiSwVerify, in the build since this session): the billing-kbn code
     ''' typed on a side must be the code of one of the billing kbns valid on the voucher's date (IsCheckSeikyuKbn, the
-    ''' check F10 and the field's exit run); an unknown code is refused, a listed one passes. The screen is built and
-    ''' loaded on the menu's thread with the seeded user, as the menu opens it (its message boxes are closed there).
+    ''' check F10 and the field's exit run); an unknown code is refused, a listed one passes. The screen is opened by its
+    ''' menu button (built with the menu's user context, which its InitializeComponent already reads; its message boxes are answered).
     ''' </summary>
     <Collection("Database")>
     Public Class M2SwVerifyTests
-        Private ReadOnly ui As MenuJobTests.MenuThread = UiThread.Common
 
         <Fact>
         Public Sub TheTypedBillingCodeMustBeAKbnOfTheDate()
             Dim unknownRefused As Boolean = False
             Dim listedPasses As Boolean = False
             Dim listed As String = Nothing
-            Dim failure As String = ui.Run(Function()
-                                               Dim menu As frmZaiFwMenu = Program.CreateMenu()
-                                               Dim f As New frmZaiSwVerify()
-                                               Try
-                                                   f.UserContext = menu.UserContext
-                                                   f.Show()
-                                                   Application.DoEvents()
-                                                   Dim check As MethodInfo = GetType(frmZaiSwVerify).GetMethod("IsCheckSeikyuKbn", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                                   Dim kbns = New Jalnorex.Ixvorio.Zai.Fw.UI.ServiceGateway.ZaiFwSeikyuKbnLogicGW().GetSeikyuKbn(menu.UserContext, ZaiFwUIUtil.GetZeiritsuValidDate(menu.UserContext, ZaiFwConst.KiKbn.TouKi), False, False)
-                                                   If kbns Is Nothing OrElse kbns.Count = 0 Then Return "no billing kbn in the seed for the date"
-                                                   listed = kbns(0).Code.ToString()
-                                                   unknownRefused = CBool(check.Invoke(f, New Object() {"98765", True}))
-                                                   listedPasses = Not CBool(check.Invoke(f, New Object() {listed, True}))
-                                                   Return Nothing
-                                               Finally
-                                                   f.Close()
-                                                   f.Dispose()
-                                                   menu.Close()
-                                                   menu.Dispose()
-                                               End Try
-                                           End Function, TimeSpan.FromSeconds(90))
+            Dim failure As String = Nothing
+            Dim job As New BMenuJob(Function(f) False)
+            job.Run("mnuSwVerify", Sub(f)
+                                       Dim context As Jalnorex.Ixvorio.Framework.Data.UserContextData = DirectCast(f, frmZaiSwVerify).UserContext
+                                       Dim check As MethodInfo = GetType(frmZaiSwVerify).GetMethod("IsCheckSeikyuKbn", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                       Dim kbns = New Jalnorex.Ixvorio.Zai.Fw.UI.ServiceGateway.ZaiFwSeikyuKbnLogicGW().GetSeikyuKbn(context, ZaiFwUIUtil.GetZeiritsuValidDate(context, ZaiFwConst.KiKbn.TouKi), False, False)
+                                       If kbns Is Nothing OrElse kbns.Count = 0 Then failure = "no billing kbn in the seed for the date" : Return
+                                       listed = kbns(0).Code.ToString()
+                                       unknownRefused = CBool(check.Invoke(f, New Object() {"98765", True}))
+                                       listedPasses = Not CBool(check.Invoke(f, New Object() {listed, True}))
+                                   End Sub)
             Assert.Null(failure)
+            Assert.Empty(job.Errors)
             Assert.True(unknownRefused, "an unknown code passed")
             Assert.True(listedPasses, "the listed code " & listed & " was refused")
         End Sub
@@ -63,32 +53,19 @@ Namespace UI
 
             Dim shown As Decimal() = Nothing
             Dim count As String = Nothing
-            Dim failure As String
+            Dim job As New BMenuJob(Function(f) False)
             Try
-            failure = ui.Run(Function()
-                                               Dim menu As frmZaiFwMenu = Program.CreateMenu()
-                                               Dim f As New frmZaiSwVerify()
-                                               Try
-                                                   f.UserContext = menu.UserContext
-                                                   f.Show()
-                                                   Application.DoEvents()
-                                                   CType(f.Controls.Find("uclVerifyTsuki", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 5
-                                                   GetType(frmZaiSwVerify).GetMethod("SelectVerifyTsuki", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
-                                                   Dim rows = CType(GetType(frmZaiSwVerify).GetField("rowShiwakeDenpyo", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), ZaiShiwakeDenpyoData.M_ZaiShiwakeDenpyoRow())
-                                                   shown = rows.Select(Function(r) r.Kingaku).ToArray()
-                                                   count = f.Controls.Find("lblDenpyoMaisu", True).Single().Text
-                                                   Return Nothing
-                                               Finally
-                                                   f.Close()
-                                                   f.Dispose()
-                                                   menu.Close()
-                                                   menu.Dispose()
-                                               End Try
-                                           End Function, TimeSpan.FromSeconds(90))
+                job.Run("mnuSwVerify", Sub(f)
+                                           CType(f.Controls.Find("uclVerifyTsuki", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 5
+                                           GetType(frmZaiSwVerify).GetMethod("SelectVerifyTsuki", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
+                                           Dim rows = CType(GetType(frmZaiSwVerify).GetField("rowShiwakeDenpyo", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), ZaiShiwakeDenpyoData.M_ZaiShiwakeDenpyoRow())
+                                           shown = rows.Select(Function(r) r.Kingaku).ToArray()
+                                           count = f.Controls.Find("lblDenpyoMaisu", True).Single().Text
+                                       End Sub)
             Finally
                 Call New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiShiwakeDenpyoDac().DeleteInfo("0001", 1, 9831)
             End Try
-            Assert.True(failure Is Nothing, failure)
+            Assert.Empty(job.Errors)
             Assert.Contains(5432D, shown)
             Assert.Equal(shown.Length.ToString(), count)
         End Sub

@@ -416,7 +416,7 @@ Public Class U2AcrossScreensTests
     End Sub
 
     ''' <summary>A key from the keyboard: it goes to the control that has the focus (to none when none has it).</summary>
-    Private Shared Sub KeyToFocused(screen As Form, key As Keys)
+    Friend Shared Sub KeyToFocused(screen As Form, key As Keys)
         Dim focused As Control = Descendants(screen).FirstOrDefault(Function(c) c.Focused)
         If focused IsNot Nothing Then
             GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(focused, {Message.Create(focused.Handle, &H100, New IntPtr(key), IntPtr.Zero)})
