@@ -16,6 +16,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             MyBase.New()
             Me.UseVisualStyleBackColor = False
             MyBase.BackColor = m_BackColorInternal
+            JalnorexRadioButton.DrawCaptionAsWindows(Me)
         End Sub
 
         ''' <summary>Enterキーでクリックを実行するか</summary>

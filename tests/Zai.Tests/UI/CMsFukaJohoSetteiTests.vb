@@ -4,8 +4,7 @@ Imports Jalnorex.Ixvorio.Zai.Ms.UI.ServiceGateway
 ''' <summary>
 ''' The additional information setting (003 frmZaiMsFukaJohoSettei, menu mnuMsFukaJohoSettei): with the
 ''' account breakdown chosen, closing asks to create the additional information first; answered Yes,
-''' the choice is saved in the basic information. (The usage rows it creates come one per breakdown
-''' form of M_ZaiKbnNameInfo 84, which the seed doesn't hold.)
+''' the choice is saved in the basic information.
 ''' </summary>
 <Collection("Database")>
 Public Class CMsFukaJohoSetteiTests

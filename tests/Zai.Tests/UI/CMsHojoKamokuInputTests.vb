@@ -7,7 +7,8 @@ Imports Jalnorex.Ixvorio.Framework.UI
 ''' The sub-account input (003 frmZaiMsHojoKamokuInput, menu mnuMsHojoKamokuInput): with the account 131 (普通預金)
 ''' chosen by its code and its sub-accounts switched on, a sub-account typed on the sheet's second line (code 001, name
 ''' テスト補助) is saved when the screen closes, and the screen opened again lists it for the account. The account's
-''' settings, its sub-accounts and the history rows the save writes are put back at the end.
+''' settings, its sub-accounts and the history rows the save writes are put back at the end. On opening, the (disabled)
+''' 拡張補助 button shows its caption.
 ''' </summary>
 <Collection("Database")>
 Public Class CMsHojoKamokuInputTests
@@ -19,11 +20,13 @@ Public Class CMsHojoKamokuInputTests
         Dim start As Date = Date.Now.AddMinutes(-1)
         Dim stored As New List(Of String)()
         Dim listed As String = Nothing
+        Dim captioned As Boolean
         Dim job As New BMenuJob(Function(f) False)
         Using con As SqlConnection = Connection.Create("Pap05DB")
             con.Open()
             Try
                 job.Run("mnuMsHojoKamokuInput", Sub(screen)
+                                                    captioned = ShowsCaption(screen.Controls.Find("btnKakuchoHojo", True).Single())
                                                     Dim sheet As JalnorexMultiRowSheetEx = ChooseAccount(screen)
                                                     DirectCast(screen.Controls.Find("optHojoShiyoKbn1", True).Single(), RadioButton).Checked = True
                                                     Application.DoEvents()
@@ -61,7 +64,16 @@ Public Class CMsHojoKamokuInputTests
         ' Line 0 is the account's blank sub-account (internal ID 0) the save creates; the typed one gets the next ID.
         Assert.Equal(New String() {"0  補助ｺｰﾄﾞ指定なし", "1 001 テスト補助"}, stored.ToArray())
         Assert.Equal("001 テスト補助", listed)
+        Assert.True(captioned, "the 拡張補助 button shows no caption")
     End Sub
+
+    ''' <summary>Whether the button's face, inside its border, holds the drawn caption's pixels.</summary>
+    Private Shared Function ShowsCaption(ByVal b As Control) As Boolean
+        Using bmp As New System.Drawing.Bitmap(b.Width, b.Height)
+            b.DrawToBitmap(bmp, New System.Drawing.Rectangle(0, 0, b.Width, b.Height))
+            Return Enumerable.Range(4, b.Width - 8).Any(Function(x) Enumerable.Range(4, b.Height - 8).Any(Function(y) Math.Abs(CInt(bmp.GetPixel(x, y).R) - b.BackColor.R) + Math.Abs(CInt(bmp.GetPixel(x, y).G) - b.BackColor.G) + Math.Abs(CInt(bmp.GetPixel(x, y).B) - b.BackColor.B) > 60))
+        End Using
+    End Function
 
     ''' <summary>Types the account code 131 as the user does (the code box's own Validated chooses the account).</summary>
     Private Shared Function ChooseAccount(ByVal screen As Form) As JalnorexMultiRowSheetEx

@@ -272,17 +272,21 @@ Public Class U2AcrossScreensTests
 
     ''' <summary>
     ''' 01-39 additional information, the account breakdown chosen: 帳表別設定 (the creation it asks for answered Yes) opens
-    ''' the statements' settings, whose list heads its columns in words. The creation and the choice are undone after.
+    ''' the statements' settings, whose list heads its columns in words and lists the breakdown statements (the first 預貯金).
+    ''' The creation and the choice are undone after.
     ''' </summary>
     <Fact>
     Public Sub TheStatementSettingsHeadTheirColumns()
         Dim missing As New List(Of String)()
         Dim seen As Boolean
+        Dim listed As String = Nothing
         Dim context As Jalnorex.Ixvorio.Framework.Data.UserContextData = Nothing
         Dim job As New BMenuJob(Function(f)
                                     If f.Name <> "frmZaiMsChohyoSetteiKus" Then Return False
                                     seen = True
                                     missing.AddRange(Unheaded(f, "shtUchiwakeshoName"))
+                                    Dim view As DataGridView = f.Controls.Find("shtUchiwakeshoName", True).Single().Controls.OfType(Of DataGridView)().Single()
+                                    If view.Rows.Count > 0 Then listed = CStr(view.Rows(0).Cells(0).FormattedValue)
                                     f.Close()
                                     Return True
                                 End Function)
@@ -304,6 +308,7 @@ Public Class U2AcrossScreensTests
         End Try
         Assert.True(seen, String.Join(" | ", job.Errors.Concat(job.Messages)))
         Assert.True(missing.Count = 0, String.Join(Environment.NewLine, missing))
+        Assert.Equal("預貯金", listed)
     End Sub
 
     ''' <summary>
