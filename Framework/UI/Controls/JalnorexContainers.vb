@@ -155,6 +155,25 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
 
+        ''' <summary>
+        ''' A header wider than the box goes on over the lines it needs, as the screens lay their contents out under it (01-35's
+        ''' third box is a line taller, its options a line lower); Mono's box draws one line, on past its frame.
+        ''' </summary>
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            Dim room As Integer = Me.Width - 16
+            Dim line As Size = TextRenderer.MeasureText(Me.Text, Me.Font)
+            If line.Width <= room Then
+                MyBase.OnPaint(e)
+                Return
+            End If
+            Dim header As Size = TextRenderer.MeasureText(Me.Text, Me.Font, New Size(room, Integer.MaxValue), TextFormatFlags.WordBreak)
+            ControlPaint.DrawBorder3D(e.Graphics, New Rectangle(0, line.Height \ 2, Me.Width, Me.Height - line.Height \ 2), Border3DStyle.Etched)
+            Using back As New SolidBrush(Me.BackColor)
+                e.Graphics.FillRectangle(back, 6, 0, header.Width + 4, header.Height)
+            End Using
+            TextRenderer.DrawText(e.Graphics, Me.Text, Me.Font, New Rectangle(8, 0, room, header.Height), Me.ForeColor, TextFormatFlags.WordBreak)
+        End Sub
+
     End Class
 
     ''' <summary>

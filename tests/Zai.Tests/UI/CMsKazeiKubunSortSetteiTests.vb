@@ -6,12 +6,23 @@ Imports Jalnorex.Ixvorio.Zai.Ms.UI.ServiceGateway
 ''' <summary>
 ''' The tax category guide order (003 frmZaiMsKazeiKubunSortSettei, menu mnuMsKazeiKubunSortSettei):
 ''' [↑] on the second category moves it above the first, and closing saves the new order (the two
-''' categories exchange their sort numbers).
+''' categories exchange their sort numbers). The third box's header, wider than the box, goes on on its second line
+''' (the box is laid out a line taller for it) inside the frame.
 ''' </summary>
 <Collection("Database")>
 Public Class CMsKazeiKubunSortSetteiTests
 
     Private ReadOnly ui As MenuJobTests.MenuThread = UiThread.Common
+
+    ''' <summary>Whether the box's header colour stands between its first line and the box's contents.</summary>
+    Private Shared Function SecondHeaderLineDrawn(ByVal box As Control) As Boolean
+        Dim top As Integer = TextRenderer.MeasureText(box.Text, box.Font).Height
+        Dim bottom As Integer = box.Controls.Cast(Of Control)().Min(Function(c) c.Top)
+        Using bmp As New System.Drawing.Bitmap(box.Width, box.Height)
+            box.DrawToBitmap(bmp, New System.Drawing.Rectangle(0, 0, box.Width, box.Height))
+            Return Enumerable.Range(8, box.Width - 16).Any(Function(x) Enumerable.Range(top, bottom - top).Any(Function(y) Math.Abs(CInt(bmp.GetPixel(x, y).R) - box.ForeColor.R) + Math.Abs(CInt(bmp.GetPixel(x, y).G) - box.ForeColor.G) + Math.Abs(CInt(bmp.GetPixel(x, y).B) - box.ForeColor.B) < 120))
+        End Using
+    End Function
 
     <Fact>
     Public Sub UpOnTheSecondCategorySavesItFirst()
@@ -30,6 +41,7 @@ Public Class CMsKazeiKubunSortSetteiTests
                                                    Application.DoEvents()
                                                    frm = Application.OpenForms.Cast(Of Form)().SingleOrDefault(Function(f) f.Name = "frmZaiMsKazeiKubunSortSettei" AndAlso f.Visible)
                                                    If frm Is Nothing Then Return "the menu opened no screen"
+                                                   If Not SecondHeaderLineDrawn(frm.Controls.Find("gpbUseKazeiKbnReverseCharge", True)(0)) Then Return "the third box's header has no second line"
                                                    DirectCast(frm.Controls.Find("dgdKazeiKbn", True)(0), JalnorexMultiRowSheetEx).ActivePosition = New MPosition(1, 0, 0)
                                                    DirectCast(frm.Controls.Find("btnUp", True)(0), Button).PerformClick()
                                                    frm.Close()
