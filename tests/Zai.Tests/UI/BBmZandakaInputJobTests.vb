@@ -27,7 +27,6 @@ Public Class BBmZandakaInputJobTests
             Dim bumonKanri As Object() = ClientSettings.Switch(departments)
             Try
                 Exec(con, "INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, @p0, 'B49', N'B49部門', '', '0', '0', '0', '0', 1)", BumonNaibuID)
-                Exec(con, "UPDATE M_ZaiKanjoKamoku SET BumonShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuCode = 511")
                 job.Run("mnuBmZandakaInput", Sub(screen)
                                                  screen.Controls.Find("uclBumonCode", True).Single().Controls.Find("txtBumonCode", True).Single().Focus()
                                                  ' Keys into the focused box: the code, Enter (to 月別入力), Tab (入力年月), Tab (経過月), the month
@@ -65,7 +64,6 @@ Public Class BBmZandakaInputJobTests
                 End Using
             Finally
                 Exec(con, "DELETE FROM M_ZaiBumonKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID)
-                Exec(con, "UPDATE M_ZaiKanjoKamoku SET BumonShiyoKbn = 0 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuCode = 511")
                 Exec(con, "DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID)
                 ClientSettings.Restore(departments, bumonKanri)
             End Try

@@ -8,8 +8,8 @@ Imports Jalnorex.Ixvorio.Framework.UI
 ''' whose 設定 quotes the department's accounts; back on the screen an annual budget typed on the first account's row
 ''' is spread over the months and stored for that department, account and the current period (M_ZaiBumonYosan, KiKbn 1)
 ''' by 確認; accounts left blank get no row. The
-''' department is this test's own, and the sales account (511) is made a department account for the test; its
-''' rows are deleted and the account put back at the end.
+''' department is this test's own (the sales account 511 is a department account in the seed); its
+''' rows are deleted at the end.
 ''' </summary>
 <Collection("Database")>
 Public Class M4BmYosanInputJobTests
@@ -36,7 +36,6 @@ Public Class M4BmYosanInputJobTests
             Try
                 Exec(con, "INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, BumonLevel, SortNumber, KyotsuhiBumon) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7)",
                      "0001", 1, BumonNaibuID, "M4Y", "M4予算部門", "0", BumonNaibuID, "0")
-                Exec(con, "UPDATE M_ZaiKanjoKamoku SET BumonShiyoKbn = @p2 WHERE JimushoID = @p0 AND NaibuID = @p1 AND KamokuCode = @p3", "0001", 1, 1, 511)
                 Dim departments As Object()() = New Object()() {New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}}
                 Dim bumonKanri As Object() = ClientSettings.Switch(departments)
                 Try
@@ -73,7 +72,6 @@ Public Class M4BmYosanInputJobTests
                 End Using
             Finally
                 Exec(con, "DELETE FROM M_ZaiBumonYosan WHERE JimushoID = @p0 AND NaibuID = @p1 AND BumonNaibuID = @p2", "0001", 1, BumonNaibuID)
-                Exec(con, "UPDATE M_ZaiKanjoKamoku SET BumonShiyoKbn = @p2 WHERE JimushoID = @p0 AND NaibuID = @p1 AND KamokuCode = @p3", "0001", 1, 0, 511)
                 Exec(con, "DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = @p0 AND NaibuID = @p1 AND BumonNaibuID = @p2", "0001", 1, BumonNaibuID)
             End Try
         End Using
