@@ -298,6 +298,11 @@ INSERT INTO M_FwkReportList (GroupCode, ClassName1, FormName, LastUpdateUserID, 
 -- fixed guide texts of the screens (the guide panel shows the row of its screen's FormID; GuideID = FormID)
 INSERT INTO M_FwkFixGuide (GuideID, GuideInfo, FormID, LastUpdateUserID, LastUpdateTime) VALUES (N'frmZaiKsOutput', N'決算書を出力します。出力する帳表、出力の種類、金額単位を選んでください。', N'frmZaiKsOutput', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkFixGuide (GuideID, GuideInfo, FormID, LastUpdateUserID, LastUpdateTime) VALUES (N'frmZaiKsHikakuOutput', N'比較決算書を出力します。出力する帳表、出力の種類、金額単位を選んでください。', N'frmZaiKsHikakuOutput', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkFixGuide (GuideID, GuideInfo, FormID, LastUpdateUserID, LastUpdateTime) VALUES (N'frmZaiKcErrorCheckListOutput', N'仕訳エラーチェックリストを出力します。出力する帳表、出力の種類と、チェック期間・実施ユーザ名・実施日時を出力するかを選んでください。', N'frmZaiKcErrorCheckListOutput', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkFixGuide (GuideID, GuideInfo, FormID, LastUpdateUserID, LastUpdateTime) VALUES (N'frmZaiKcShohizeiErrorListOutput', N'消費税エラーチェックリストを出力します。出力する帳表、出力の種類と、チェック期間・実施ユーザ名・実施日時を出力するかを選んでください。', N'frmZaiKcShohizeiErrorListOutput', N'zai01', N'2026-04-01');
+-- (a page of a screen, TreePageBase2, by the page's name)
+INSERT INTO M_FwkFixGuide (GuideID, GuideInfo, FormID, LastUpdateUserID, LastUpdateTime) VALUES (N'frmZaiFw2DaichoYoshikiSettei', N'プロジェクト台帳の出力様式を設定します。取引の発生しないプロジェクト、伝票番号、科目コード、会計事務所名、消費税区分等を出力するかを選んでください。', N'frmZaiFw2DaichoYoshikiSettei', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkFixGuide (GuideID, GuideInfo, FormID, LastUpdateUserID, LastUpdateTime) VALUES (N'frmZaiFw2GokiTaihiTaishakuYoshikiSettei', N'五期対比貸借対照表の出力様式を設定します。予約印刷時の決算仕訳と出力単位、前期以前金額、すう勢基準を選んでください。', N'frmZaiFw2GokiTaihiTaishakuYoshikiSettei', N'zai01', N'2026-04-01');
 
 -- output style of the client (the output screens read row 0; every setting at its default, NULL read as 0/''; the trial
 -- balance's line spacing '0' 自動 as its style screen writes it, 058 frmZaiFw2ShisanhyoYoshikiSettei.4.vb:458-461, since

@@ -224,23 +224,33 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         ''' <summary>固定ガイドの対象外とするコントロール名</summary>
         Public Property FixGuideExclusionControlNames As New List(Of String)()
 
-        Private m_Form As FormBase
-
-        ''' <summary>画面のロード時に、画面IDの固定ガイド文(M_FwkFixGuide の GuideID = FormID の行)があれば表示します</summary>
-        Protected Overrides Sub OnParentChanged(e As EventArgs)
-            MyBase.OnParentChanged(e)
+        ''' <summary>
+        ''' 表示の初めに、画面IDの固定ガイド文(M_FwkFixGuide の GuideID = FormID の行)があれば表示します。
+        ''' 画面のページ(TreePageBase2)に置かれたガイドは、そのページの名前が画面IDです
+        ''' </summary>
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            MyBase.OnLoad(e)
             Dim f As FormBase = TryCast(Me.FindForm(), FormBase)
-            If f Is Nothing OrElse f Is m_Form Then Return
-            If m_Form IsNot Nothing Then RemoveHandler m_Form.Load, AddressOf Form_Load
-            m_Form = f
-            AddHandler f.Load, AddressOf Form_Load
-        End Sub
-
-        Private Sub Form_Load(sender As Object, e As EventArgs)
-            If m_Form.UserContext Is Nothing Then Return
-            Dim guide As String = New ServiceGateway.FwkFixGuideLogicGW().GetGuideData(m_Form.UserContext, m_Form.FormID).GetGuideinfo(m_Form.FormID)
+            If f Is Nothing OrElse f.UserContext Is Nothing Then Return
+            Dim page As Control = Me.Parent
+            While page IsNot Nothing AndAlso TypeOf page IsNot TreePageBase2
+                page = page.Parent
+            End While
+            ' (画面の Load より先なので、画面IDが未設定なら FormBase.OnLoad と同じく画面のクラス名です)
+            Dim id As String = If(page IsNot Nothing, page.Name, If(f.FormID <> "", f.FormID, f.GetType().Name))
+            Dim guide As String = New ServiceGateway.FwkFixGuideLogicGW().GetGuideData(f.UserContext, id).GetGuideinfo(id)
             If guide <> "" Then FixGuideString = guide
         End Sub
+
+        ''' <summary>説明文(FixGuideString): 画面がコードで Text に設定したガイド文も表示します</summary>
+        Public Overrides Property Text As String
+            Get
+                Return FixGuideString
+            End Get
+            Set(value As String)
+                FixGuideString = value
+            End Set
+        End Property
 
         ''' <summary>確認ボタン領域を空けて表示するか</summary>
         Public Property UseConfirmArea As Boolean

@@ -137,9 +137,9 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                 AddHandler m_GuideForm.DgdGuide.EnteredCell, Sub(s, e) m_RowTaken = True
             End If
             If m_FollowedTarget IsNot TargetControl Then
-                If m_FollowedTarget IsNot Nothing Then RemoveHandler m_FollowedTarget.TextChanged, AddressOf Target_TextChanged
+                If m_FollowedTarget IsNot Nothing Then RemoveHandler m_FollowedTarget.TextChanged, AddressOf Target_TextChanged : RemoveHandler m_FollowedTarget.LostFocus, AddressOf Target_LostFocus
                 m_FollowedTarget = TargetControl
-                If m_FollowedTarget IsNot Nothing Then AddHandler m_FollowedTarget.TextChanged, AddressOf Target_TextChanged
+                If m_FollowedTarget IsNot Nothing Then AddHandler m_FollowedTarget.TextChanged, AddressOf Target_TextChanged : AddHandler m_FollowedTarget.LostFocus, AddressOf Target_LostFocus
             End If
             m_GuideForm.Text = GuideTitle
             m_GuideForm.Font = Me.Font
@@ -164,6 +164,16 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
         Private Sub Target_TextChanged(sender As Object, e As EventArgs)
             FollowTarget()
+        End Sub
+
+        ''' <summary>
+        ''' 入力欄を離れたら(ダイアログなど別の画面へ移ったときも)ガイドを隠します(ダイアログの間は Close が効きません)。
+        ''' 入力欄の Leave が先に閉じていればそのまま、一覧をクリックしてガイドへ移ったときは隠しません
+        ''' </summary>
+        Private Sub Target_LostFocus(sender As Object, e As EventArgs)
+            DirectCast(sender, Control).BeginInvoke(New MethodInvoker(Sub()
+                                                                          If m_GuideForm IsNot Nothing AndAlso Not m_GuideForm.ContainsFocus AndAlso Not DirectCast(sender, Control).Focused Then m_GuideForm.Hide()
+                                                                      End Sub))
         End Sub
 
         ''' <summary>

@@ -7,8 +7,8 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' <summary>
 ''' The accounting-data extraction jobs of 019. The menu's start gives the office its default extraction title
 ''' (ZaiFwMenuLogic.SetKaikeiDataChushutsuDefaultData: 残高出力用, file 抽出１, eight detail items).
-''' mnuSpKaikeiDataChushutsu (frmZaiSpKaikeiDataChushutsu): the title is added to the chosen list, month April, F10
-''' answered Yes, its folder dialog cancelled, then F10 typed on the keyboard (the screen has the focus again), answered Yes,
+''' mnuSpKaikeiDataChushutsu (frmZaiSpKaikeiDataChushutsu): the title is added to the chosen list, month April typed (its
+''' box shows its voucher-count popup), F10 answered Yes, its folder dialog cancelled (the popup no longer shows), then F10 typed on the keyboard (the screen has the focus again), answered Yes,
 ''' and the folder dialog OK on the office's export folder (M_FwkFolderSetting ExportFolderPath, set
 ''' by the test to a temp folder): the file is written there with the seeded client's name and accounts.
 ''' mnuSpKaikeiDataHyodaiInput (frmZaiSpKaikeiDataHyodaiInput): SF8 on the second line copies the title above;
@@ -33,6 +33,7 @@ Public Class BSpKaikeiDataJobTests
                                     Return True
                                 End Function)
         Dim written As String() = Nothing
+        Dim popupShown, popupAfter As Boolean
         Using con As SqlConnection = Connection.Create("Pap05DB")
             con.Open()
             Try
@@ -41,8 +42,12 @@ Public Class BSpKaikeiDataJobTests
                 job.Run("mnuSpKaikeiDataChushutsu", Sub(screen)
                                                         DirectCast(screen.Controls.Find("dgdHyodai", True).Single(), JalnorexMultiRowSheetEx).ActivePosition = New GrapeCity.Win.ElTabelle.MPosition(0, 0, 0)
                                                         DirectCast(screen.Controls.Find("btnTsuika", True).Single(), Button).PerformClick()
-                                                        DirectCast(screen.Controls.Find("uclExportMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                                        ' the month typed into its box, which shows its voucher-count popup while it has the focus
+                                                        Dim month As Control = screen.Controls.Find("txtTsukiAppoint", True).Single()
+                                                        BMenuJob.Type(month, "4")
+                                                        popupShown = Application.OpenForms.OfType(Of JalnorexGuideForm2)().Any(Function(f) f.Visible)
                                                         BMenuJob.Press(screen, 10)
+                                                        popupAfter = Application.OpenForms.OfType(Of JalnorexGuideForm2)().Any(Function(f) f.Visible)
                                                         U2AcrossScreensTests.KeyToFocused(screen, Keys.F10)
                                                     End Sub)
                 Dim file As String = Path.Combine(folder, "1001", "抽出１.CSV")
@@ -55,6 +60,8 @@ Public Class BSpKaikeiDataJobTests
         End Using
         Assert.Empty(job.Errors)
         Assert.True(cancelled)
+        Assert.True(popupShown, "the month box showed no popup")
+        Assert.False(popupAfter, "the month popup stayed visible over the screen after the dialogs")
         Assert.NotNull(written)
         Assert.Equal("""サンプル商事株式会社""", written(0))
         Assert.Contains("""現金"",111,"""",0,""P"",""B"",4321,0,4321,4321,0,0,4321,4321", written)

@@ -46,14 +46,19 @@ Public Class KcCheckJobTests
     ''' <summary>
     ''' 10-41 仕訳エラーチェック: a pattern as its setting screen stores it (amounts 100,000 to 999,999,999, the rest left as
     ''' the screen clears it), its 実行 clicked in the pattern grid (the cell then shows a tick), 当期 4/1 to 4/30 typed and F10 開始: the error list shows the
-    ''' April sale of 110,000 under the pattern (voucher number and amount), not the 50,000 one, and counts one voucher.
+    ''' April sale of 110,000 under the pattern (voucher number and amount), not the 50,000 one, and counts one voucher; its
+    ''' F9 output dialog shows its guide text.
     ''' </summary>
     <Fact>
     Public Sub F10ListsTheVoucherOfTheTickedPattern()
         Dim total As String = Nothing, pattern As String = Nothing
         Dim ticked As Boolean
         Dim rows As New List(Of String)()
-        Dim job As New BMenuJob(Function(f) False)
+        Dim guide As String = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name = "frmZaiKcErrorCheckListOutput" Then guide = f.Controls.Find("JalnorexFixGuide1", True).Single().Controls(0).Text
+                                    Return False
+                                End Function)
         Try
             For Each v In {"99321,901,110000", "99322,902,50000"}
                 Dim x As String() = v.Split(","c)
@@ -84,6 +89,7 @@ Public Class KcCheckJobTests
                                                        For r As Integer = 0 To grid.MaxMRows - 1
                                                            rows.Add(grid(r, 0, 0).Text & ":" & grid(r, 9, 0).Text)
                                                        Next
+                                                       BMenuJob.Press(list, 9)
                                                        list.Close() : Application.DoEvents()
                                                    End Sub)
         Finally
@@ -93,6 +99,7 @@ Public Class KcCheckJobTests
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
         Assert.True(ticked, "the clicked 実行 cell doesn't show a tick")
         Assert.Equal("高額 1: 901:110000", pattern & " " & total & ": " & String.Join(" ", rows))
+        Assert.Equal("仕訳エラーチェックリストを出力します。出力する帳表、出力の種類と、チェック期間・実施ユーザ名・実施日時を出力するかを選んでください。", guide)
     End Sub
 
     ''' <summary>Whether the cell, as the view paints it, shows a tick: dark marks inside its check box (an empty box has none)</summary>

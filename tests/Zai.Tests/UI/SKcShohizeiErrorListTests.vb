@@ -8,7 +8,7 @@ Namespace UI
     ''' <summary>
     ''' The consumption-tax error check (mnuKcShohizeiErrorList, frmZaiKcShohizeiErrorList): its period dialog
     ''' answered with May to May and OK, the screen lists the month's voucher whose debit tax category is none of the
-    ''' client's (50), among its error vouchers.
+    ''' client's (50), among its error vouchers; its F9 output dialog shows its guide text.
     ''' </summary>
     <Collection("Database")>
     Public Class SKcShohizeiErrorListTests
@@ -23,7 +23,9 @@ Namespace UI
             row.KariInputKbn = "0" : row.KashiInputKbn = "0" : row.Kingaku = 4321 : row.Tekiyo = "kc error" : row.InputSortNumber = 9871
             ds.M_ZaiShiwakeDenpyo.AddM_ZaiShiwakeDenpyoRow(row)
             Dim listed As Integer() = Nothing
+            Dim guide As String = Nothing
             Dim job As New BMenuJob(Function(f)
+                                        If f.Name = "frmZaiKcShohizeiErrorListOutput" Then guide = f.Controls.Find("JalnorexFixGuide1", True).Single().Controls(0).Text
                                         If TypeOf f IsNot frmZaiKcShohizeiErrorCheckKikanSettei Then Return False
                                         DirectCast(f.Controls.Find("uclFromCheckKikan", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 5
                                         DirectCast(f.Controls.Find("uclToCheckKikan", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 5
@@ -35,12 +37,14 @@ Namespace UI
                 job.Run("mnuKcShohizeiErrorList", Sub(screen)
                                                       Assert.IsType(Of frmZaiKcShohizeiErrorList)(screen)
                                                       listed = DirectCast(GetType(frmZaiKcShohizeiErrorList).GetProperty("ShohizeiErrorSerialNumber", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(screen), Integer())
+                                                      BMenuJob.Press(screen, 9)
                                                   End Sub)
             Finally
                 Call New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiShiwakeDenpyoDac().DeleteInfo("0001", 1, 9871)
             End Try
             Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
             Assert.Contains(9871, listed)
+            Assert.Equal("消費税エラーチェックリストを出力します。出力する帳表、出力の種類と、チェック期間・実施ユーザ名・実施日時を出力するかを選んでください。", guide)
         End Sub
 
     End Class

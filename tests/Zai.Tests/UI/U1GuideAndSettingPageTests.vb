@@ -10,7 +10,7 @@ Imports Jalnorex.Ixvorio.Zai.Fw2.UI
 ''' InitializeGuide, DisplayGuide then shows the guide's list), each output-style page of 058 in its host
 ''' frmZaiFw2PrintStyleInput opened from the output screen whose type picks the page, and the detailed slip
 ''' search from the [詳細検索] button of the slip search control of an output screen.
-''' Each must show without an exception or an error box. Then the rules the account box and its guide hold
+''' Each must show without an exception or an error box (and a page's guide panel not the Designer's placeholder digits). Then the rules the account box and its guide hold
 ''' for input (code/ID conversion, the unknown-code check, leading zeros, Enter/Esc in the guide), and the
 ''' work of the user-menu setting screen (mnuFwUserMenuSettei).
 ''' </summary>
@@ -81,11 +81,12 @@ Public Class U1GuideAndSettingPageTests
         Yield New Object() {"frmZaiFw2CheckListYoshikiSettei", "frmZaiSwCheckListOutput"}
         Yield New Object() {"frmZaiFw2ShohyoHozonchoYoshikiSettei", "frmZaiShShohyoHozonchoOutput"}
         Yield New Object() {"frmZaiFw2ShohizeiKamokuUchiwakeYoshikiSettei", "frmZaiShKamokuOutput"}
+        Yield New Object() {"frmZaiFw2DaichoYoshikiSettei", "frmZaiPjDaichoOutput"}
     End Function
 
     <Theory, MemberData(NameOf(SettingPages))>
     Public Sub SettingPageShowsInItsHost(pageName As String, ownerName As String)
-        Dim shownPage As String = Nothing
+        Dim shownPage As String = Nothing, guide As String = Nothing
         Dim failure As String = Nothing
         UiThread.Run(Sub()
                          failure = Watch(Sub(menu, mark)
@@ -112,6 +113,8 @@ Public Class U1GuideAndSettingPageTests
                                                      Application.DoEvents()
                                                  End While
                                                  If host.CurrentPage IsNot Nothing Then shownPage = host.CurrentPage.Name
+                                                 ' the page's guide panel shows its guide text (M_FwkFixGuide by the page's name), not the Designer's placeholder digits
+                                                 If host.CurrentPage IsNot Nothing Then guide = String.Concat(host.CurrentPage.Controls.OfType(Of JalnorexFixGuide)().Select(Function(g) g.Controls(0).Text))
                                              Finally
                                                  host.Dispose()
                                                  owner.Close()
@@ -120,6 +123,7 @@ Public Class U1GuideAndSettingPageTests
                                          End Sub)
                      End Sub)
         If failure Is Nothing AndAlso shownPage <> pageName Then failure = "the host showed " & If(shownPage, "no page")
+        If failure Is Nothing AndAlso If(guide, "").Contains("１２３４５６７８９０") Then failure = "its guide shows the placeholder digits"
         If KnownPageGaps.Any(Function(g) g.StartsWith(pageName & ":")) Then
             Assert.True(failure IsNot Nothing, pageName & " shows now: take it out of KnownPageGaps.")
         Else
