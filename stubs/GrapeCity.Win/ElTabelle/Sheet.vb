@@ -1834,9 +1834,15 @@ Namespace GrapeCity.Win.ElTabelle
             End Set
         End Property
 
+        ''' <summary>The edited cell while its edit is left (LeaveEdit): the value typed, which the record's cell takes when a
+        ''' handler validates the edit or after the event; and that record's cell</summary>
+        Private m_Edited As MCell, m_EditedCell As Cell
+
+        ''' <summary>The current cell; while its edit is left, the editor's (the value typed, the record's cell still the one before)</summary>
         <Browsable(False)>
         Public ReadOnly Property ActiveCell As MCell
             Get
+                If m_Edited IsNot Nothing AndAlso m_Edited.GridRow = CurrentRow AndAlso m_Edited.GridColumn = CurrentColumn Then Return m_Edited
                 Dim p As MPosition = ActivePosition
                 Return Item(p)
             End Get
@@ -1971,10 +1977,18 @@ Namespace GrapeCity.Win.ElTabelle
                 Case MKeyAction.NextColumn : MoveBy(0, 1, False)
                 Case MKeyAction.RightMargin : MoveBy(0, GridColumnCount(), False)
                 Case MKeyAction.PreviousCell, MKeyAction.MTabPrevious : MoveBy(0, -1, True)
-                Case MKeyAction.EndKey : MoveBy(0, GridColumnCount(), False)
+                Case MKeyAction.EndKey : CommitEdit() : MoveBy(0, GridColumnCount(), False)
                 Case MKeyAction.HomeKey : MoveBy(0, -GridColumnCount(), False)
                 Case MKeyAction.EndEdit : EditState = False
+                Case MKeyAction.Validation : CommitEdit()
             End Select
+        End Sub
+
+        ''' <summary>The record's cell takes the value of the edit being left (as the handlers left it through ActiveCell)</summary>
+        Private Sub CommitEdit()
+            If m_Edited Is Nothing Then Return
+            m_EditedCell.TakeValue(m_Edited) : m_EditedCell.ImeMode = m_Edited.ImeMode
+            m_Edited = Nothing
         End Sub
 
         ''' <summary>Rows shown from a DataTable, DataView or DataSet (with DataMember): one record per row, cells by column name</summary>
@@ -2115,7 +2129,19 @@ Namespace GrapeCity.Win.ElTabelle
 
         Protected Overrides Sub OnEditEnded(row As Integer, column As Integer)
             Dim e As New MLeaveEditEventArgs(ToMPosition(row, column))
-            RaiseEvent LeaveEdit(Me, e)
+            ' as Sheet's: while the edit is left, the record's cell holds its value from before and the active cell the value
+            ' typed; the cell takes it when a handler validates the edit (MKeyAction.Validation, LastColumn) or after the event
+            Dim cell As Cell = FindCell(row, column)
+            If BeforeEdit IsNot Nothing AndAlso cell IsNot Nothing AndAlso BeforeEdit.GridRow = row AndAlso BeforeEdit.GridColumn = column Then
+                m_Edited = DirectCast(cell.Copy(), MCell) : m_EditedCell = cell
+                cell.TakeValue(BeforeEdit)
+            End If
+            BeforeEdit = Nothing
+            Try
+                RaiseEvent LeaveEdit(Me, e)
+            Finally
+                CommitEdit()
+            End Try
             If e.NewPositionSet Then
                 ' a handler chose the cell to go to after the edit
                 Dim redirect As MPosition = e.NewPosition

@@ -3,8 +3,10 @@ Imports Jalnorex.Ixvorio.Zai.Ms.UI.ServiceGateway
 
 ''' <summary>
 ''' The additional information setting (003 frmZaiMsFukaJohoSettei, menu mnuMsFukaJohoSettei): with the
-''' account breakdown chosen, closing asks to create the additional information first; answered Yes,
-''' the choice is saved in the basic information.
+''' account breakdown chosen, 帳表別設定 asks to create the additional information first; answered Yes, the
+''' statements open, and on the first one's 設定 an account code typed with the keys on a new line of its account
+''' list (frmZaiMsKamokuSettei) adds that account, its name shown; closed, the choice is saved in the basic
+''' information and the account with the statement.
 ''' </summary>
 <Collection("Database")>
 Public Class CMsFukaJohoSetteiTests
@@ -13,10 +15,36 @@ Public Class CMsFukaJohoSetteiTests
     Public Sub ChoosingTheBreakdownAskedYesSavesTheChoice()
         Dim context = Program.CreateMenu().UserContext
         Try
-            Dim closed As Boolean = False
-            Dim job As New BMenuJob(Function(f) False)
+            Dim closed As Boolean = False, shown As String = Nothing
+            Dim button = Function(f As Form, name As String) DirectCast(f.Controls.Find(name, True).Single(), Button)
+            Dim job As New BMenuJob(Function(f)
+                                        Select Case f.Name
+                                            Case "frmZaiMsChohyoSetteiKus"
+                                                ' 設定 once the answer of this dialog is over (the account dialog it opens is answered in turn), then 確認
+                                                f.BeginInvoke(New Action(Sub()
+                                                                             BMenuJob.Click(f.Controls.Find("shtUchiwakeshoName", True).Single(), 2, 0)
+                                                                             button(f, "btnBaseAffirmation").PerformClick()
+                                                                         End Sub))
+                                                Return True
+                                            Case "frmZaiMsKamokuSettei"
+                                                ' 普通預金 added by 追加, 135 typed on the next line
+                                                Dim list = DirectCast(f.Controls.Find("dgdUchiwakekamokuList", True).Single(), GrapeCity.Win.ElTabelle.MultiRowSheet)
+                                                BMenuJob.Click(f.Controls.Find("dgdKanjoKamokuList", True).Single(), 0, 1)
+                                                button(f, "btnTsuika").PerformClick()
+                                                Application.DoEvents()
+                                                BMenuJob.Click(list, 0, 1)
+                                                BMenuJob.GridView(list).Focus()
+                                                J02SwJobTests.Keyboard(f, "135~")
+                                                shown = list(1, 1, 0).Text
+                                                button(f, "btnEntry").PerformClick()
+                                                Return True
+                                        End Select
+                                        Return False
+                                    End Function)
             job.Run("mnuMsFukaJohoSettei", Sub(frm)
                                                DirectCast(frm.Controls.Find("optKamokuUchiwakeInfoKbn1", True)(0), RadioButton).Checked = True
+                                               button(frm, "btnKamokuChohyobetsuSettei").PerformClick()
+                                               Application.DoEvents()
                                                frm.Close()
                                                Application.DoEvents()
                                                closed = frm.IsDisposed
@@ -27,6 +55,8 @@ Public Class CMsFukaJohoSetteiTests
 
             Dim saved = New ZaiMsFukaJohoSetteiBusinessLogicGW().GetData(context)
             Assert.True(saved.ZaiBasicInfoData.M_ZaiBasicInfo(0).UchiwakeshoShiyoKbn)
+            Assert.Equal("売掛金", shown)
+            Assert.Equal(1, saved.ZaiFukaInfoKamokuSetteiData.C_ZaiFukaInfoKamokuSettei.Select("KamokuCode = 135 AND ShiyoKbn = '1'").Length)
         Finally
             Dim data = New ZaiMsFukaJohoSetteiBusinessLogicGW().GetData(context)
             data.ZaiBasicInfoData.M_ZaiBasicInfo(0).UchiwakeshoShiyoKbn = False
