@@ -15,7 +15,7 @@ Public Class CMsFukaJohoSetteiTests
     Public Sub ChoosingTheBreakdownAskedYesSavesTheChoice()
         Dim context = Program.CreateMenu().UserContext
         Try
-            Dim closed As Boolean = False, shown As String = Nothing
+            Dim closed As Boolean = False, shown As String = Nothing, added As String() = Nothing
             Dim button = Function(f As Form, name As String) DirectCast(f.Controls.Find(name, True).Single(), Button)
             Dim job As New BMenuJob(Function(f)
                                         Select Case f.Name
@@ -35,7 +35,10 @@ Public Class CMsFukaJohoSetteiTests
                                                 BMenuJob.Click(list, 0, 1)
                                                 BMenuJob.GridView(list).Focus()
                                                 J02SwJobTests.Keyboard(f, "135~")
-                                                shown = list(1, 1, 0).Text
+                                                ' each list as its user sees it: the added account the same in both, 135 on the next line
+                                                Dim seen = Function(g As Control, row As Integer) String.Join("|", BMenuJob.GridView(g).Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText & "=" & Convert.ToString(BMenuJob.GridView(g)(c.Index, row).FormattedValue)))
+                                                shown = seen(list, 1)
+                                                added = {seen(f.Controls.Find("dgdKanjoKamokuList", True).Single(), 1), seen(list, 0)}
                                                 button(f, "btnEntry").PerformClick()
                                                 Return True
                                         End Select
@@ -55,7 +58,8 @@ Public Class CMsFukaJohoSetteiTests
 
             Dim saved = New ZaiMsFukaJohoSetteiBusinessLogicGW().GetData(context)
             Assert.True(saved.ZaiBasicInfoData.M_ZaiBasicInfo(0).UchiwakeshoShiyoKbn)
-            Assert.Equal("売掛金", shown)
+            Assert.Equal("科目コード=135|表示名称=売掛金", shown)
+            Assert.Equal(added(0), added(1))
             Assert.Equal(1, saved.ZaiFukaInfoKamokuSetteiData.C_ZaiFukaInfoKamokuSettei.Select("KamokuCode = 135 AND ShiyoKbn = '1'").Length)
         Finally
             Dim data = New ZaiMsFukaJohoSetteiBusinessLogicGW().GetData(context)
