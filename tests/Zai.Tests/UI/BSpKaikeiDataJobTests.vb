@@ -44,10 +44,11 @@ Public Class BSpKaikeiDataJobTests
                                                         DirectCast(screen.Controls.Find("btnTsuika", True).Single(), Button).PerformClick()
                                                         ' the month typed into its box, which shows its voucher-count popup while it has the focus
                                                         Dim month As Control = screen.Controls.Find("txtTsukiAppoint", True).Single()
+                                                        Dim earlier = Application.OpenForms.OfType(Of JalnorexGuideForm2)().Where(Function(f) f.Visible).ToList()
                                                         BMenuJob.Type(month, "4")
-                                                        popupShown = Application.OpenForms.OfType(Of JalnorexGuideForm2)().Any(Function(f) f.Visible)
+                                                        popupShown = Application.OpenForms.OfType(Of JalnorexGuideForm2)().Any(Function(f) f.Visible AndAlso Not earlier.Contains(f))
                                                         BMenuJob.Press(screen, 10)
-                                                        popupAfter = Application.OpenForms.OfType(Of JalnorexGuideForm2)().Any(Function(f) f.Visible)
+                                                        popupAfter = Application.OpenForms.OfType(Of JalnorexGuideForm2)().Any(Function(f) f.Visible AndAlso Not earlier.Contains(f))
                                                         U2AcrossScreensTests.KeyToFocused(screen, Keys.F10)
                                                     End Sub)
                 Dim file As String = Path.Combine(folder, "1001", "抽出１.CSV")
