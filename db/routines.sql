@@ -83,20 +83,54 @@ GO
 -- (M_ZaiShiwakeDenpyo, DeleteKbn 0) as one line: the account, sub-account and department of the side, the debit
 -- (Kari) or credit (Kashi) amount (Kingaku), and its month Tsukisu: 13 for settlement vouchers (KessanKbn 2) of the year,
 -- else the month 1-12 whose dates hold DenpyoDate. KessanNashi is 1 for the vouchers that are not settlement vouchers.
+-- A voucher that keeps its outside tax (IsZeigakuDenpyoOmit, a side of InputKbn 1, none of 2) posts as 031
+-- ZaiFw2DenpyoSearchLogic's per-account totals take it (GetHasseigaku, GetZeinukiHasseigaku): the side of InputKbn 0
+-- its Hasseigaku and the other side's tax, a side of InputKbn 1 its Hasseigaku, and that side's tax one more line on
+-- the 仮受/仮払消費税 account (the first account of the element KariukeShohizei / KaribaraiShohizei, as 007
+-- ZaiKanjoKamokuDac.SelectInfoByYosoShikibetsuID takes it).
 CREATE FUNCTION UF_ZaiFwGetShiwakeTsukiMeisai (@JimushoID nvarchar(20), @NaibuID int, @KiKbn int)
 RETURNS TABLE
 AS
 RETURN (
     SELECT S.KamokuNaibuID, S.HojoNaibuID, S.BumonNaibuID, T.Tsukisu, S.KessanNashi, S.Kari, S.Kashi
       FROM (SELECT D.KariKamokuNaibuID AS KamokuNaibuID, D.KariHojoNaibuID AS HojoNaibuID, D.KariBumonNaibuID AS BumonNaibuID,
-                   CAST(D.DenpyoDate AS datetime) AS DenpyoDate, CASE WHEN D.KessanKbn = '2' THEN 0 ELSE 1 END AS KessanNashi, ISNULL(D.Kingaku, 0) AS Kari, 0 AS Kashi
+                   CAST(D.DenpyoDate AS datetime) AS DenpyoDate, CASE WHEN D.KessanKbn = '2' THEN 0 ELSE 1 END AS KessanNashi,
+                   CASE WHEN D.IsZeigakuDenpyoOmit = 1 AND (D.KariInputKbn = '1' OR D.KashiInputKbn = '1') AND ISNULL(D.KariInputKbn, '') <> '2' AND ISNULL(D.KashiInputKbn, '') <> '2'
+                        THEN ISNULL(D.KariHasseigaku, 0) + CASE WHEN D.KariInputKbn = '0' THEN ISNULL(D.KashiKariUkeShohizei, 0) + ISNULL(D.KashiKariBaraiShohizei, 0) ELSE 0 END
+                        ELSE ISNULL(D.Kingaku, 0) END AS Kari, 0 AS Kashi
               FROM M_ZaiShiwakeDenpyo AS D
              WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0
             UNION ALL
             SELECT D.KashiKamokuNaibuID, D.KashiHojoNaibuID, D.KashiBumonNaibuID,
-                   CAST(D.DenpyoDate AS datetime) AS DenpyoDate, CASE WHEN D.KessanKbn = '2' THEN 0 ELSE 1 END, 0, ISNULL(D.Kingaku, 0)
+                   CAST(D.DenpyoDate AS datetime) AS DenpyoDate, CASE WHEN D.KessanKbn = '2' THEN 0 ELSE 1 END, 0,
+                   CASE WHEN D.IsZeigakuDenpyoOmit = 1 AND (D.KariInputKbn = '1' OR D.KashiInputKbn = '1') AND ISNULL(D.KariInputKbn, '') <> '2' AND ISNULL(D.KashiInputKbn, '') <> '2'
+                        THEN ISNULL(D.KashiHasseigaku, 0) + CASE WHEN D.KashiInputKbn = '0' THEN ISNULL(D.KariKariUkeShohizei, 0) + ISNULL(D.KariKariBaraiShohizei, 0) ELSE 0 END
+                        ELSE ISNULL(D.Kingaku, 0) END
               FROM M_ZaiShiwakeDenpyo AS D
-             WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0) AS S
+             WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0
+            UNION ALL
+            SELECT (SELECT TOP 1 K.KamokuNaibuID
+                      FROM M_ZaiYosoShikibetsu AS Y
+                      JOIN M_ZaiKanjoKamoku AS K ON K.JimushoID = Y.JimushoID AND K.NaibuID = @NaibuID AND K.YosoKbn LIKE Y.YosoKbn + '%'
+                     WHERE Y.JimushoID = @JimushoID AND Y.KamokuKbn = '0' AND Y.YosoShikibetsuID = Z.YosoShikibetsuID
+                     ORDER BY Y.YosoKbn, K.KamokuCodeChar),
+                   NULL, Z.BumonNaibuID, Z.DenpyoDate, Z.KessanNashi, Z.Kari, Z.Kashi
+              FROM (SELECT 'KariukeShohizei' AS YosoShikibetsuID, D.KariBumonNaibuID AS BumonNaibuID, CAST(D.DenpyoDate AS datetime) AS DenpyoDate,
+                           CASE WHEN D.KessanKbn = '2' THEN 0 ELSE 1 END AS KessanNashi, ISNULL(D.KariKariUkeShohizei, 0) AS Kari, 0 AS Kashi
+                      FROM M_ZaiShiwakeDenpyo AS D
+                     WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0 AND D.IsZeigakuDenpyoOmit = 1 AND (D.KariInputKbn = '1' OR D.KashiInputKbn = '1') AND ISNULL(D.KariInputKbn, '') <> '2' AND ISNULL(D.KashiInputKbn, '') <> '2' AND D.KariInputKbn = '1'
+                    UNION ALL
+                    SELECT 'KaribaraiShohizei', D.KariBumonNaibuID, CAST(D.DenpyoDate AS datetime), CASE WHEN D.KessanKbn = '2' THEN 0 ELSE 1 END, ISNULL(D.KariKariBaraiShohizei, 0), 0
+                      FROM M_ZaiShiwakeDenpyo AS D
+                     WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0 AND D.IsZeigakuDenpyoOmit = 1 AND (D.KariInputKbn = '1' OR D.KashiInputKbn = '1') AND ISNULL(D.KariInputKbn, '') <> '2' AND ISNULL(D.KashiInputKbn, '') <> '2' AND D.KariInputKbn = '1'
+                    UNION ALL
+                    SELECT 'KariukeShohizei', D.KashiBumonNaibuID, CAST(D.DenpyoDate AS datetime), CASE WHEN D.KessanKbn = '2' THEN 0 ELSE 1 END, 0, ISNULL(D.KashiKariUkeShohizei, 0)
+                      FROM M_ZaiShiwakeDenpyo AS D
+                     WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0 AND D.IsZeigakuDenpyoOmit = 1 AND (D.KariInputKbn = '1' OR D.KashiInputKbn = '1') AND ISNULL(D.KariInputKbn, '') <> '2' AND ISNULL(D.KashiInputKbn, '') <> '2' AND D.KashiInputKbn = '1'
+                    UNION ALL
+                    SELECT 'KaribaraiShohizei', D.KashiBumonNaibuID, CAST(D.DenpyoDate AS datetime), CASE WHEN D.KessanKbn = '2' THEN 0 ELSE 1 END, 0, ISNULL(D.KashiKariBaraiShohizei, 0)
+                      FROM M_ZaiShiwakeDenpyo AS D
+                     WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0 AND D.IsZeigakuDenpyoOmit = 1 AND (D.KariInputKbn = '1' OR D.KashiInputKbn = '1') AND ISNULL(D.KariInputKbn, '') <> '2' AND ISNULL(D.KashiInputKbn, '') <> '2' AND D.KashiInputKbn = '1') AS Z) AS S
       JOIN UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS T
         ON T.KiKbn = CAST(@KiKbn AS int) AND S.DenpyoDate BETWEEN T.KikanFrom AND T.KikanTo
        AND ((T.Tsukisu = 13 AND S.KessanNashi = 0) OR (T.Tsukisu <> 13 AND S.KessanNashi = 1))

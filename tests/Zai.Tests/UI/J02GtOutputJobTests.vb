@@ -72,8 +72,10 @@ Public Class J02GtOutputJobTests
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
         Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
         Assert.Contains("110,000", result.Text)
-        ' The assets total line (普通預金 totals into 資産): its balance, and 普通預金's share of it.
-        Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: 資産\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 110,000"), result.Text)
+        ' The assets total line (普通預金 totals into 資産): its balance, the voucher's tax included, and 普通預金's share of it.
+        Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: 資産\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 121,000"), result.Text)
+        ' The voucher's tax on 仮受消費税's credit side.
+        Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: 仮受消費税\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox KashikataHasseiGaku: 11,000"), result.Text)
         Assert.Contains("Koseihi: 100.0", result.Text)
     End Sub
 
@@ -123,14 +125,14 @@ Public Class J02GtOutputJobTests
     End Sub
 
     <Theory>
-    <InlineData("mnuGtNikiHikakuShisanhyoOutput", "ZaiGtNikiHikakuShisanhyoOutputEditControl")>
-    <InlineData("mnuGtRengetsuTaishakuOutput", "ZaiGtRengetsuTaishakuOutputEditControl")>
-    <InlineData("mnuGtRengetsuSonnekiOutput", "ZaiGtRengetsuSonnekiOutputEditControl")>
-    Public Sub ComparisonAndMonthlyStatementsPrintAprilsAmounts(menuID As String, reportClass As String)
+    <InlineData("mnuGtNikiHikakuShisanhyoOutput", "ZaiGtNikiHikakuShisanhyoOutputEditControl", "110,000")>
+    <InlineData("mnuGtRengetsuTaishakuOutput", "ZaiGtRengetsuTaishakuOutputEditControl", "121,000")>
+    <InlineData("mnuGtRengetsuSonnekiOutput", "ZaiGtRengetsuSonnekiOutputEditControl", "110,000")>
+    Public Sub ComparisonAndMonthlyStatementsPrintAprilsAmounts(menuID As String, reportClass As String, amount As String)
         Dim result = Print(menuID, reportClass, "uclFromOutputMonth uclToOutputMonth")
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
         Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
-        Assert.Contains("110,000", result.Text)
+        Assert.Contains(amount, result.Text)
     End Sub
 
     ''' <summary>The test's April voucher: 普通預金 110,000 to 売上高 (its 11,000 tax kept in the voucher).</summary>

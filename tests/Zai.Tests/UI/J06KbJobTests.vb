@@ -118,14 +118,14 @@ Public Class J06KbJobTests
 
     ''' <summary>
     ''' 06-41 経営分析資料 (its cover, named in the output style, then its survey 営業内容調べ with April's sales, 110 thousand,
-    ''' in its first line) and 06-42 決算書項目内容 (the voucher's 110,000 under the total accounts 流動資産 and 経常損益, which
+    ''' in its first line) and 06-42 決算書項目内容 (the voucher's 121,000, its tax with it, under 流動資産 and 110,000 under 経常損益, the total accounts
     ''' 普通預金 and 売上高 total into; with April's purchases of goods 30,000 from the deposit and of a building 50,000 on
     ''' account, 30,000 under 棚卸資産 and 50,000 under 固定資産 and 有形固定資産): April typed, PDF chosen, F9 prints the
     ''' reports the list offers.
     ''' </summary>
     <Theory>
     <InlineData("mnuKbKeieiBunsekiOutput", "ZaiKbKeieiBunsekiOutputEdit", "uclFromOutputMonth uclToOutputMonth", False, "Title: 経営分析資料|Form ZaiKbEigyoNaiyoShirabeOutputEdit|Kingaku(1):                 110")>
-    <InlineData("mnuKbKessanKomokuOutput", "ZaiKbKessanKomokuOutputEdit", "uclOutputMonth", True, "KomonsakiName: サンプル商事株式会社|TaiKingaku(1):             110,000|SonKingaku(6):             110,000|TaiKingaku(5):              30,000|TaiKingaku(6):              50,000|TaiKingaku(7):              50,000")>
+    <InlineData("mnuKbKessanKomokuOutput", "ZaiKbKessanKomokuOutputEdit", "uclOutputMonth", True, "KomonsakiName: サンプル商事株式会社|TaiKingaku(1):             121,000|SonKingaku(6):             110,000|TaiKingaku(5):              30,000|TaiKingaku(6):              50,000|TaiKingaku(7):              50,000")>
     Public Sub AnalysisReportIsListedAndPrinted(menuID As String, reportClass As String, months As String, purchases As Boolean, printed As String)
         Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
         Try
@@ -170,7 +170,7 @@ Public Class J06KbJobTests
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
         Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
         Assert.Contains("Form ZaiKbKeieiNaiyoShirabe", result.Text)
-        Assert.Matches("TaiKingaku\(1\):\s+110", result.Text)
+        Assert.Matches("TaiKingaku\(1\):\s+121", result.Text)
     End Sub
 
     ''' <summary>

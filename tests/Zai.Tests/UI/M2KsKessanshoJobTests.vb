@@ -67,7 +67,7 @@ Public Class M2KsKessanshoJobTests
         Dim text As String = File.ReadAllText(printed(0))
         Assert.Contains("TextBox YakuinText1", text)
         Assert.Matches(New Regex(" KomonsakiName1: サンプル商事株式会社\r?$", RegexOptions.Multiline), text)
-        Assert.Matches(New Regex(" KamokuName1: 普\s+通\s+預\s+金\r?\n(?:.*\r?\n)*?.* Kingaku: 110,000\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" KamokuName1: 普\s+通\s+預\s+金\r?\n(?:.*\r?\n)*?.* Kingaku: 121,000\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" KamokuName1: 仮\s+払\s+消\s+費\s+税\r?\n(?:.*\r?\n)*?.* Kingaku: 8,000\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" KamokuNameL1: 売\s+上\s+高\r?\n(?:.*\r?\n)*?.* KingakuL: 110,000\r?$", RegexOptions.Multiline), text)
     End Sub
