@@ -650,6 +650,8 @@ Public Class ZaiHjNenkanShukeiOutputCreateLogic
         ' their sub-account. For example, with range 100 to 300, account 200 passes with any
         ' sub-account. Account 100 passes only if its sub-account is at or after HojoCodeFrom.
         IsCodeRange = False
+        ' The sub-account box pads a typed code with blanks ("1" reads "1   "), the blank sub-account's code is blanks: compared without trailing blanks.
+        hojoKamokuCode = hojoKamokuCode.TrimEnd()
 
         If Not nenkanShukeiInputData.KamokuCodeFrom <= kamokuCode Then
         ElseIf Not kamokuCode <= nenkanShukeiInputData.KamokuCodeTo Then
@@ -664,8 +666,8 @@ Public Class ZaiHjNenkanShukeiOutputCreateLogic
                     ''開始と終了の科目が同じである場合の補助部分の開始と終了による考慮を行う 2009/02/19
                     If ((nenkanShukeiInputData.HojoCodeFrom.Equals(String.Empty) And _
                          nenkanShukeiInputData.HojoCodeTo.Equals(String.Empty)) Or _
-                         (String.Compare(nenkanShukeiInputData.HojoCodeFrom, hojoKamokuCode) < 1 And _
-                          String.Compare(hojoKamokuCode, nenkanShukeiInputData.HojoCodeTo) < 1)) Then
+                         (String.Compare(nenkanShukeiInputData.HojoCodeFrom.TrimEnd(), hojoKamokuCode) < 1 And _
+                          String.Compare(hojoKamokuCode, nenkanShukeiInputData.HojoCodeTo.TrimEnd()) < 1)) Then
 
                         IsCodeRange = True
 
@@ -673,14 +675,14 @@ Public Class ZaiHjNenkanShukeiOutputCreateLogic
                 Else
                     If (nenkanShukeiInputData.KamokuCodeFrom = kamokuCode) AndAlso _
                        (nenkanShukeiInputData.HojoCodeFrom.Equals(String.Empty) Or _
-                        String.Compare(nenkanShukeiInputData.HojoCodeFrom, hojoKamokuCode) < 1) Then
+                        String.Compare(nenkanShukeiInputData.HojoCodeFrom.TrimEnd(), hojoKamokuCode) < 1) Then
 
                         IsCodeRange = True
 
                     End If
                     If (nenkanShukeiInputData.KamokuCodeTo = kamokuCode) AndAlso _
                        (nenkanShukeiInputData.HojoCodeTo.Equals(String.Empty) Or _
-                        String.Compare(hojoKamokuCode, nenkanShukeiInputData.HojoCodeTo) < 1) Then
+                        String.Compare(hojoKamokuCode, nenkanShukeiInputData.HojoCodeTo.TrimEnd()) < 1) Then
 
                         IsCodeRange = True
 

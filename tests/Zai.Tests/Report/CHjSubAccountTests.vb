@@ -135,7 +135,7 @@ Public Class CHjSubAccountTests
     End Sub
 
     ''' <summary>
-    ''' mnuHjNenkanShukeiOutput (04-53, 当期 up to March, the account typed as both ends of the range): PDF, F9; the
+    ''' mnuHjNenkanShukeiOutput (04-53, 当期 up to March, the account and its sub-account 1, typed, as both ends of the range): PDF, F9; the
     ''' report carries the voucher's 54,321 on its day, and closing the screen leaves no error.
     ''' </summary>
     <Fact>
@@ -146,8 +146,12 @@ Public Class CHjSubAccountTests
                                                                     DirectCast(frm.Controls.Find("optOutputKbn0", True).Single(), RadioButton).Checked = True
                                                                     DirectCast(frm.Controls.Find("uclOutputMonth", True).Single(), Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor).Value = 3
                                                                     For Each name As String In {"uclFromKamokuCode", "uclToKamokuCode"}
-                                                                        DirectCast(frm.Controls.Find(name, True).Single(), Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwKamokuHojoIDTextEditor).KamokuCode = Urikake
+                                                                        Dim range = DirectCast(frm.Controls.Find(name, True).Single(), Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwKamokuHojoIDTextEditor)
+                                                                        range.KamokuCode = Urikake
+                                                                        BMenuJob.Type(range.Controls.Find("txtHojoCode", True).Single(), "1")
                                                                     Next
+                                                                    frm.Controls.Find("txtOutputTitle", True).Single().Focus()
+                                                                    Application.DoEvents()
                                                                 End Sub)
                                   Assert.Contains("54,321", text)
                               End Sub)
