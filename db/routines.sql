@@ -3681,6 +3681,10 @@ GO
 -- departments within @JiBumonCodeFrom-To when given (per department, 3 and 4, only the sides that name a department of the
 -- client: 060 frmZaiBmMotochoOutput builds a page per department). Zandaka is left to the caller; the colour, total-transfer and
 -- @outputKbn switches are taken and not used.
+-- A voucher that keeps its outside tax (IsZeigakuDenpyoOmit, a side of InputKbn 1, none of 2) stands as 046
+-- ZaiGtMotochoLogic.CreateTannitsuToMotocho(.6.vb) / CreateTannitsuToMotochoZeigakuShiwake(.7.vb) make its rows: the side of
+-- InputKbn 0 its Kingaku and the other side's tax, a side of InputKbn 1 its Hasseigaku, and that side's tax a row of its
+-- own on the 仮受/仮払消費税 account (as UF_ZaiFwGetShiwakeTsukiMeisai takes it), its counterpart the other side.
 CREATE PROCEDURE UP_ZaiGtGetMotochoData
     @JimushoID nvarchar(20),
     @NaibuID int,
@@ -3743,7 +3747,9 @@ Side (SerialNumber, Tsukisu, DenpyoDate, KessanKbn, NaibuTorihikiKbn, InputSortN
            D.KariKamokuNaibuID, ISNULL(D.KariHojoNaibuID, 0), ISNULL(D.KariBumonNaibuID, 0), D.KariInputKbn, D.KariZeiritsuKbn, D.KariKazeiKbn, D.KariSeikyuKbn,
            ISNULL(D.KariKariUkeShohizei, 0) + ISNULL(D.KariKariBaraiShohizei, 0),
            D.KashiKamokuNaibuID, ISNULL(D.KashiHojoNaibuID, 0), ISNULL(D.KashiBumonNaibuID, 0), D.KashiInputKbn, D.KashiZeiritsuKbn, D.KashiKazeiKbn, D.KashiSeikyuKbn,
-           ISNULL(D.Kingaku, 0)
+           CASE WHEN D.IsZeigakuDenpyoOmit = 1 AND (D.KariInputKbn = '1' OR D.KashiInputKbn = '1') AND ISNULL(D.KariInputKbn, '') <> '2' AND ISNULL(D.KashiInputKbn, '') <> '2'
+                THEN CASE WHEN D.KariInputKbn = '1' THEN ISNULL(D.KariHasseigaku, 0) ELSE ISNULL(D.Kingaku, 0) END + CASE WHEN D.KariInputKbn = '0' THEN ISNULL(D.KashiKariUkeShohizei, 0) + ISNULL(D.KashiKariBaraiShohizei, 0) ELSE 0 END
+                ELSE ISNULL(D.Kingaku, 0) END
       FROM M_ZaiShiwakeDenpyo AS D
       JOIN Tsuki AS T ON CAST(D.DenpyoDate AS datetime) BETWEEN T.KikanFrom AND T.KikanTo
                      AND ((T.Tsukisu = 13 AND D.KessanKbn = '2') OR (T.Tsukisu <> 13 AND ISNULL(D.KessanKbn, '0') <> '2'))
@@ -3754,11 +3760,43 @@ Side (SerialNumber, Tsukisu, DenpyoDate, KessanKbn, NaibuTorihikiKbn, InputSortN
            D.KashiKamokuNaibuID, ISNULL(D.KashiHojoNaibuID, 0), ISNULL(D.KashiBumonNaibuID, 0), D.KashiInputKbn, D.KashiZeiritsuKbn, D.KashiKazeiKbn, D.KashiSeikyuKbn,
            ISNULL(D.KashiKariUkeShohizei, 0) + ISNULL(D.KashiKariBaraiShohizei, 0),
            D.KariKamokuNaibuID, ISNULL(D.KariHojoNaibuID, 0), ISNULL(D.KariBumonNaibuID, 0), D.KariInputKbn, D.KariZeiritsuKbn, D.KariKazeiKbn, D.KariSeikyuKbn,
-           ISNULL(D.Kingaku, 0)
+           CASE WHEN D.IsZeigakuDenpyoOmit = 1 AND (D.KariInputKbn = '1' OR D.KashiInputKbn = '1') AND ISNULL(D.KariInputKbn, '') <> '2' AND ISNULL(D.KashiInputKbn, '') <> '2'
+                THEN CASE WHEN D.KashiInputKbn = '1' THEN ISNULL(D.KashiHasseigaku, 0) ELSE ISNULL(D.Kingaku, 0) END + CASE WHEN D.KashiInputKbn = '0' THEN ISNULL(D.KariKariUkeShohizei, 0) + ISNULL(D.KariKariBaraiShohizei, 0) ELSE 0 END
+                ELSE ISNULL(D.Kingaku, 0) END
       FROM M_ZaiShiwakeDenpyo AS D
       JOIN Tsuki AS T ON CAST(D.DenpyoDate AS datetime) BETWEEN T.KikanFrom AND T.KikanTo
                      AND ((T.Tsukisu = 13 AND D.KessanKbn = '2') OR (T.Tsukisu <> 13 AND ISNULL(D.KessanKbn, '0') <> '2'))
      WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0 AND (@KessanShiwakeKbn <> 1 OR ISNULL(D.KessanKbn, '0') <> '2')
+    UNION ALL
+    SELECT D.SerialNumber, T.Tsukisu, CAST(D.DenpyoDate AS datetime), D.KessanKbn, D.NaibuTorihikiKbn, D.InputSortNumber, D.DenpyoNumber, D.Tekiyo,
+           D.KakuninMarkNaibuID, D.InputStyleKbn, D.ModeKbn, D.TokureiName, '0',
+           (SELECT TOP 1 K.KamokuNaibuID FROM M_ZaiYosoShikibetsu AS Y
+              JOIN M_ZaiKanjoKamoku AS K ON K.JimushoID = Y.JimushoID AND K.NaibuID = @NaibuID AND K.YosoKbn LIKE Y.YosoKbn + '%'
+             WHERE Y.JimushoID = @JimushoID AND Y.KamokuKbn = '0' AND Y.YosoShikibetsuID = CASE WHEN ISNULL(D.KariKariUkeShohizei, 0) <> 0 THEN 'KariukeShohizei' ELSE 'KaribaraiShohizei' END
+             ORDER BY Y.YosoKbn, K.KamokuCodeChar),
+           0, ISNULL(D.KariBumonNaibuID, 0), '0', D.KariZeiritsuKbn, D.KariKazeiKbn, D.KariSeikyuKbn, 0,
+           D.KashiKamokuNaibuID, ISNULL(D.KashiHojoNaibuID, 0), ISNULL(D.KashiBumonNaibuID, 0), D.KashiInputKbn, D.KashiZeiritsuKbn, D.KashiKazeiKbn, D.KashiSeikyuKbn,
+           ISNULL(D.KariKariUkeShohizei, 0) + ISNULL(D.KariKariBaraiShohizei, 0)
+      FROM M_ZaiShiwakeDenpyo AS D
+      JOIN Tsuki AS T ON CAST(D.DenpyoDate AS datetime) BETWEEN T.KikanFrom AND T.KikanTo
+                     AND ((T.Tsukisu = 13 AND D.KessanKbn = '2') OR (T.Tsukisu <> 13 AND ISNULL(D.KessanKbn, '0') <> '2'))
+     WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0 AND (@KessanShiwakeKbn <> 1 OR ISNULL(D.KessanKbn, '0') <> '2')
+       AND D.IsZeigakuDenpyoOmit = 1 AND (D.KariInputKbn = '1' OR D.KashiInputKbn = '1') AND ISNULL(D.KariInputKbn, '') <> '2' AND ISNULL(D.KashiInputKbn, '') <> '2' AND D.KariInputKbn = '1' AND ISNULL(D.KariKariUkeShohizei, 0) + ISNULL(D.KariKariBaraiShohizei, 0) <> 0
+    UNION ALL
+    SELECT D.SerialNumber, T.Tsukisu, CAST(D.DenpyoDate AS datetime), D.KessanKbn, D.NaibuTorihikiKbn, D.InputSortNumber, D.DenpyoNumber, D.Tekiyo,
+           D.KakuninMarkNaibuID, D.InputStyleKbn, D.ModeKbn, D.TokureiName, '1',
+           (SELECT TOP 1 K.KamokuNaibuID FROM M_ZaiYosoShikibetsu AS Y
+              JOIN M_ZaiKanjoKamoku AS K ON K.JimushoID = Y.JimushoID AND K.NaibuID = @NaibuID AND K.YosoKbn LIKE Y.YosoKbn + '%'
+             WHERE Y.JimushoID = @JimushoID AND Y.KamokuKbn = '0' AND Y.YosoShikibetsuID = CASE WHEN ISNULL(D.KashiKariUkeShohizei, 0) <> 0 THEN 'KariukeShohizei' ELSE 'KaribaraiShohizei' END
+             ORDER BY Y.YosoKbn, K.KamokuCodeChar),
+           0, ISNULL(D.KashiBumonNaibuID, 0), '0', D.KashiZeiritsuKbn, D.KashiKazeiKbn, D.KashiSeikyuKbn, 0,
+           D.KariKamokuNaibuID, ISNULL(D.KariHojoNaibuID, 0), ISNULL(D.KariBumonNaibuID, 0), D.KariInputKbn, D.KariZeiritsuKbn, D.KariKazeiKbn, D.KariSeikyuKbn,
+           ISNULL(D.KashiKariUkeShohizei, 0) + ISNULL(D.KashiKariBaraiShohizei, 0)
+      FROM M_ZaiShiwakeDenpyo AS D
+      JOIN Tsuki AS T ON CAST(D.DenpyoDate AS datetime) BETWEEN T.KikanFrom AND T.KikanTo
+                     AND ((T.Tsukisu = 13 AND D.KessanKbn = '2') OR (T.Tsukisu <> 13 AND ISNULL(D.KessanKbn, '0') <> '2'))
+     WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0 AND (@KessanShiwakeKbn <> 1 OR ISNULL(D.KessanKbn, '0') <> '2')
+       AND D.IsZeigakuDenpyoOmit = 1 AND (D.KariInputKbn = '1' OR D.KashiInputKbn = '1') AND ISNULL(D.KariInputKbn, '') <> '2' AND ISNULL(D.KashiInputKbn, '') <> '2' AND D.KashiInputKbn = '1' AND ISNULL(D.KashiKariUkeShohizei, 0) + ISNULL(D.KashiKariBaraiShohizei, 0) <> 0
 ),
 Line AS (
     SELECT S.*, K.KamokuCode AS JiKamokuCode, K.KamokuCodeChar AS JiKamokuCodeChar, K.HyojiName AS JiHyojiName, K.KariKashiKbn AS JiTaishaku,

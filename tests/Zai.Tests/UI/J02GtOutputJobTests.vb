@@ -55,7 +55,7 @@ Public Class J02GtOutputJobTests
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors))
         Assert.NotNull(result.Text)
         Assert.Contains("J02売上", result.Text)
-        Assert.Contains("110,000", result.Text)
+        Assert.Contains("121,000", result.Text)
     End Sub
 
     <Fact>
@@ -64,6 +64,9 @@ Public Class J02GtOutputJobTests
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors))
         Assert.NotNull(result.Text)
         Assert.Contains("J02売上", result.Text)
+        ' As the trial balance: the voucher's tax a line on 仮受消費税's page, and 普通預金's line the tax included.
+        Assert.Matches(New Regex("KanjoKamokuCode: 341\r?\n(?:(?!===).*\r?\n)*?.*KashiKingaku\(\d+\):\s+11,000"), result.Text)
+        Assert.Matches(New Regex("KanjoKamokuCode: 131\r?\n(?:(?!===).*\r?\n)*?.*KariKingaku\(\d+\):\s+121,000"), result.Text)
     End Sub
 
     <Fact>
