@@ -61,11 +61,12 @@ Public Class CMsShiwakeJishoListTests
 
     ''' <summary>
     ''' 01-36: 設定 clicked on the list's first line opens the dictionary entry screen; "abc" typed key by key into its name
-    ''' (仕訳辞書名) and Tab: the name and its reading (フリガナ) each show "abc" once, as typed.
+    ''' (仕訳辞書名) and Tab: the name and its reading (フリガナ) each show "abc" once, as typed. A line typed below (131 / 511,
+    ''' 1000) and 行確定: the line list above shows it under its headers.
     ''' </summary>
     <Fact>
     Public Sub ANameTypedKeyByKeyShowsOnceAsItsReading()
-        Dim name As String = Nothing, reading As String = Nothing
+        Dim name As String = Nothing, reading As String = Nothing, listed As String = Nothing
         Dim job As New BMenuJob(Function(f) False)
         job.Run("mnuMsShiwakeJishoList", Sub(frm)
                                              BMenuJob.Click(frm.Controls.Find("dgdShiwakeJisho", True)(0), 3, 0)
@@ -77,11 +78,25 @@ Public Class CMsShiwakeJishoListTests
                                              Application.DoEvents()
                                              name = box.Text
                                              reading = entry.Controls.Find("txtTorihikiTekiyoNameFurigana", True)(0).Text
+                                             For Each typed In {({"uclKariKamokuCode", "131"}), ({"uclKashiKamokuCode", "511"}), ({"txtKingaku", "1000"})}
+                                                 Dim field As Control = entry.Controls.Find(typed(0), True)(0)
+                                                 ' An account's box is the code box inside its control.
+                                                 field = If(field.Controls.Find("txtKamokuCode", True).FirstOrDefault(), field)
+                                                 BMenuJob.Type(field, typed(1))
+                                                 GetType(Control).GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(field, New Object() {Keys.Tab})
+                                                 Application.DoEvents()
+                                             Next
+                                             DirectCast(entry.Controls.Find("btnGyoAffirmation", True)(0), Button).PerformClick()
+                                             Application.DoEvents()
+                                             Dim list = DirectCast(entry.Controls.Find("dgdShiwakeJishoMeisai", True)(0), JalnorexMultiRowSheetEx)
+                                             Dim view = BMenuJob.GridView(list)
+                                             listed = String.Join("|", Enumerable.Range(0, list.MaxMRows).Where(Function(r) list(r, 2, 0).Text <> "").Select(Function(r) String.Join(",", Enumerable.Range(0, view.ColumnCount).Where(Function(c) view.Columns(c).Visible AndAlso list(r, c, 0).Text <> "").Select(Function(c) view.Columns(c).HeaderText & "=" & list(r, c, 0).Text))))
                                              entry.Close()
                                              Application.DoEvents()
                                          End Sub)
         Assert.Empty(job.Errors)
         Assert.Equal("name abc, reading abc", "name " & name & ", reading " & reading)
+        Assert.Equal("借方=131,科目名=普通預金,貸方=511,科目名=売上高,金額=1,000", listed)
     End Sub
 
     ''' <summary>01-36: 設定 on the list's first line opens the entry screen with its whole line in view, up to the last cell (登録番号) and its クリア.</summary>
