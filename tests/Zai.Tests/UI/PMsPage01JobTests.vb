@@ -311,12 +311,12 @@ Public Class PMsPage01JobTests
     End Sub
 
     ''' <summary>
-    ''' 01-61: the chosen page (01) shows its job buttons; 32 勘定科目 chosen and 追加 into the first slot, 確認 stores it
-    ''' under that slot, and the menu's page 00 then shows the job's button.
+    ''' 01-61: the chosen page (01) shows its job buttons; 32 勘定科目 chosen and 追加 into the first slot shows its select
+    ''' number there (no menu ID), 確認 stores it under that slot, and the menu's page 00 then shows the job's button.
     ''' </summary>
     <Fact>
     Public Sub UserMenuPageShowsItsJobsAndTheAddedOneIsOnPage00()
-        Dim shown As String = Nothing, onPage00 As String = Nothing
+        Dim shown As String = Nothing, onPage00 As String = Nothing, listed As String = Nothing
         Dim job As New BMenuJob(Function(f) False)
         Try
             job.Run("mnuFwUserMenuSettei", Sub(screen)
@@ -325,6 +325,8 @@ Public Class PMsPage01JobTests
                                                shown = String.Join(",", shownButtons.Select(Function(b) b.Text).OrderBy(Function(t) t).Take(2))
                                                shownButtons.First(Function(b) b.MenuID = "mnuMsKanjoKamokuInput").Focus()
                                                DirectCast(screen.Controls.Find("btnAdd", True).Single(), Button).PerformClick()
+                                               Dim view As DataGridView = BMenuJob.GridView(screen.Controls.Find("shtUserSetteiMenu", True).Single())
+                                               listed = String.Join(",", view.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText & "=" & CStr(view(c.Index, 0).FormattedValue)))
                                                DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
                                                Application.DoEvents()
                                            End Sub)
@@ -340,6 +342,7 @@ Public Class PMsPage01JobTests
         End Try
         Assert.Empty(job.Errors)
         Assert.Equal("31 基本情報登録・訂正,32 勘定科目情報登録・訂正", shown)
+        Assert.Equal("表示位置=31,選択番号=132,表示位置=51,選択番号=", listed)
         Assert.Equal("31 勘定科目情報登録・訂正", onPage00)
     End Sub
 
