@@ -401,6 +401,43 @@ Namespace GrapeCity.Win.ElTabelle
         ''' <summary>The cell an edit commits into, as it was before (Nothing before the first commit of an edit)</summary>
         Protected BeforeEdit As Cell
 
+        ''' <summary>The edited cell while its edit is left (LeaveEdit): the value typed, which the sheet's cell takes when a
+        ''' handler validates the edit or after the event; and that cell</summary>
+        Protected Edited As Cell
+        Private m_EditedCell As Cell
+
+        ''' <summary>
+        ''' Raises the leaving of the edit of the cell: while the edit is left, the sheet's cell holds its value from before
+        ''' and the active cell (Edited) the value typed; the cell takes it (as the handlers left it) when a handler validates
+        ''' the edit (CommitEdit) or once the event is over
+        ''' </summary>
+        Protected Sub LeaveEditing(ByVal row As Integer, ByVal column As Integer, ByVal raise As Action)
+            Dim cell As Cell = FindCell(row, column)
+            If BeforeEdit IsNot Nothing AndAlso cell IsNot Nothing AndAlso BeforeEdit.GridRow = row AndAlso BeforeEdit.GridColumn = column Then
+                Edited = cell.Copy() : m_EditedCell = cell
+                cell.TakeValue(BeforeEdit)
+            End If
+            BeforeEdit = Nothing
+            Try
+                raise()
+            Finally
+                CommitEdit()
+            End Try
+        End Sub
+
+        ''' <summary>The sheet's cell takes the value of the edit being left (as the handlers left it through ActiveCell)</summary>
+        Protected Sub CommitEdit()
+            If Edited Is Nothing Then Return
+            m_EditedCell.TakeValue(Edited) : m_EditedCell.ImeMode = Edited.ImeMode
+            Edited = Nothing
+        End Sub
+
+        ''' <summary>The edited cell while its edit is left, if it is the current one</summary>
+        Protected Function EditedCurrent() As Cell
+            If Edited IsNot Nothing AndAlso Edited.GridRow = CurrentRow AndAlso Edited.GridColumn = CurrentColumn Then Return Edited
+            Return Nothing
+        End Function
+
         Private Sub View_CellValuePushed(sender As Object, e As DataGridViewCellValueEventArgs) Handles View.CellValuePushed
             Dim c As Cell = GetCell(e.RowIndex, e.ColumnIndex)
             If BeforeEdit Is Nothing Then BeforeEdit = c.Copy()
@@ -970,14 +1007,11 @@ Namespace GrapeCity.Win.ElTabelle
             End Set
         End Property
 
-        ''' <summary>The edited cell while its edit is left (LeaveEdit): the value typed, which the cell takes after the event</summary>
-        Private m_Edited As Cell
-
         ''' <summary>The current cell; while its edit is left, the editor's (the value typed, the sheet's cell still the one before)</summary>
         <Browsable(False)>
         Public ReadOnly Property ActiveCell As Cell
             Get
-                If m_Edited IsNot Nothing AndAlso m_Edited.GridRow = CurrentRow AndAlso m_Edited.GridColumn = CurrentColumn Then Return m_Edited
+                If EditedCurrent() IsNot Nothing Then Return Edited
                 Return GetCell(CurrentRow, CurrentColumn)
             End Get
         End Property
@@ -1235,22 +1269,7 @@ Namespace GrapeCity.Win.ElTabelle
 
         Protected Overrides Sub OnEditEnded(row As Integer, column As Integer)
             Dim e As New LeaveEditEventArgs() With {.Position = New Position(column, row)}
-            ' while the edit is left, the sheet's cell holds its value from before and the active cell the value typed;
-            ' the cell takes the active cell's value (as the handlers left it) once the event is over
-            Dim cell As Cell = FindCell(row, column)
-            If BeforeEdit IsNot Nothing AndAlso cell IsNot Nothing AndAlso BeforeEdit.GridRow = row AndAlso BeforeEdit.GridColumn = column Then
-                m_Edited = cell.Copy()
-                cell.TakeValue(BeforeEdit)
-            End If
-            BeforeEdit = Nothing
-            Try
-                RaiseEvent LeaveEdit(Me, e)
-            Finally
-                If m_Edited IsNot Nothing Then
-                    cell.TakeValue(m_Edited) : cell.ImeMode = m_Edited.ImeMode
-                    m_Edited = Nothing
-                End If
-            End Try
+            LeaveEditing(row, column, Sub() RaiseEvent LeaveEdit(Me, e))
             If e.NewPositionSet Then
                 ' a handler chose the cell to go to after the edit
                 Dim redirect As Position = e.NewPosition
@@ -1834,15 +1853,11 @@ Namespace GrapeCity.Win.ElTabelle
             End Set
         End Property
 
-        ''' <summary>The edited cell while its edit is left (LeaveEdit): the value typed, which the record's cell takes when a
-        ''' handler validates the edit or after the event; and that record's cell</summary>
-        Private m_Edited As MCell, m_EditedCell As Cell
-
         ''' <summary>The current cell; while its edit is left, the editor's (the value typed, the record's cell still the one before)</summary>
         <Browsable(False)>
         Public ReadOnly Property ActiveCell As MCell
             Get
-                If m_Edited IsNot Nothing AndAlso m_Edited.GridRow = CurrentRow AndAlso m_Edited.GridColumn = CurrentColumn Then Return m_Edited
+                If EditedCurrent() IsNot Nothing Then Return DirectCast(Edited, MCell)
                 Dim p As MPosition = ActivePosition
                 Return Item(p)
             End Get
@@ -1984,13 +1999,6 @@ Namespace GrapeCity.Win.ElTabelle
             End Select
         End Sub
 
-        ''' <summary>The record's cell takes the value of the edit being left (as the handlers left it through ActiveCell)</summary>
-        Private Sub CommitEdit()
-            If m_Edited Is Nothing Then Return
-            m_EditedCell.TakeValue(m_Edited) : m_EditedCell.ImeMode = m_Edited.ImeMode
-            m_Edited = Nothing
-        End Sub
-
         ''' <summary>Rows shown from a DataTable, DataView or DataSet (with DataMember): one record per row, cells by column name</summary>
         <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
         Public Property DataSource As Object
@@ -2129,19 +2137,8 @@ Namespace GrapeCity.Win.ElTabelle
 
         Protected Overrides Sub OnEditEnded(row As Integer, column As Integer)
             Dim e As New MLeaveEditEventArgs(ToMPosition(row, column))
-            ' as Sheet's: while the edit is left, the record's cell holds its value from before and the active cell the value
-            ' typed; the cell takes it when a handler validates the edit (MKeyAction.Validation, LastColumn) or after the event
-            Dim cell As Cell = FindCell(row, column)
-            If BeforeEdit IsNot Nothing AndAlso cell IsNot Nothing AndAlso BeforeEdit.GridRow = row AndAlso BeforeEdit.GridColumn = column Then
-                m_Edited = DirectCast(cell.Copy(), MCell) : m_EditedCell = cell
-                cell.TakeValue(BeforeEdit)
-            End If
-            BeforeEdit = Nothing
-            Try
-                RaiseEvent LeaveEdit(Me, e)
-            Finally
-                CommitEdit()
-            End Try
+            ' a handler validates the edit with MKeyAction.Validation or LastColumn (CommitEdit)
+            LeaveEditing(row, column, Sub() RaiseEvent LeaveEdit(Me, e))
             If e.NewPositionSet Then
                 ' a handler chose the cell to go to after the edit
                 Dim redirect As MPosition = e.NewPosition
