@@ -320,6 +320,10 @@ INSERT INTO M_ZaiOutputStyle (JimushoID, NaibuID, ShKeisanUchiZeigaiPLKamokuOutp
 -- before, ratio on net sales; NULL left them no month, so 032 read a column 'HasseiGaku0' / 'Zandaka0', the style screens refused
 -- to show, and the department two-period statement printed its prior cumulative column empty
 UPDATE M_ZaiOutputStyle SET BumonNikiHikakuSonnekiZenkiOutput = N'0', BumonNikiHikakuSonnekiSeizoGenkaKoseihiBunbo = N'0', GokiBSZennnenOutput = N'0', GokiBSSuseiKijunNen = N'0', GokiBSKessanShiwakeKbn = 1, GokiBSTanniKbn = N'0', GokiPLZennnenOutput = N'0', GokiPLSuseiKijunNen = N'0', GokiPLKessanShiwakeKbn = 1, GokiPLTanniKbn = N'0', SankiPLZennnenOutput = N'0', SankiPLHasseiKbn = N'0', SankiPLSeizoGenkaKoseihiBunbo = N'0', SankiPLKessanShiwakeKbn = 1, SankiPLTanniKbn = N'0', BumonSankiHikakuSonnekiZenkiOutput = N'0', BumonSankiHikakuSonnekiSeizoGenkaKoseihiBunbo = N'0' WHERE JimushoID = N'0001' AND NaibuID = 1;
+-- the two-period trial balance's debit and credit of the lines that follow the style (HasseiHyogenKbn '0': total lines,
+-- the income statement) at its style screen's first choice, netted ('0' 相殺して出力, 058 frmZaiFw2NikiHikakuShisanhyoYoshikiSettei);
+-- NULL left 046 ZaiGtNikiHikakuShisanhyoOutputCreateLogic.MakeZandakaMeisaiData no branch, so 売上高 and 資産 printed both empty
+UPDATE M_ZaiOutputStyle SET NikiHikakuShisanhyoSonnekiKariKashiKbn = N'0' WHERE JimushoID = N'0001' AND NaibuID = 1;
 -- the ledgers' paper at their style screen's first choice ('0' A4 白紙, 058 frmZaiFw2SoKanjoMotochoYoshikiSettei): 02-52 and 02-53
 -- name their report in their list by that value alone (038 frmZaiGtMotochoOutput.6.vb SetChohyoName, frmZaiGtHojoMotochoOutput.5.vb)
 UPDATE M_ZaiOutputStyle SET MotoPaperKbn = N'0' WHERE JimushoID = N'0001' AND NaibuID = 1;

@@ -127,8 +127,17 @@ Public Class J02GtOutputJobTests
         Assert.Contains("TextBox KashiZeiritsuKbn: 10.00%", result.Text)
     End Sub
 
+    ''' <summary>02-55: the April voucher's sides on 売上高 and on the assets total 資産 (lines whose sides follow the output style).</summary>
+    <Fact>
+    Public Sub TwoPeriodTrialBalancePrintsAprilsDebitsAndCredits()
+        Dim result = Print("mnuGtNikiHikakuShisanhyoOutput", "ZaiGtNikiHikakuShisanhyoOutputEditControl", "uclFromOutputMonth uclToOutputMonth")
+        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
+        Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
+        Assert.Matches(New Regex("TextBox KamokuName: 売上高\r?\n.*TextBox ZengetsuZandaka: 0\r?\n.*TextBox Karikata: 0\r?\n.*TextBox Kashikata: 110,000\r?\n"), result.Text)
+        Assert.Matches(New Regex("TextBox KamokuName: 資産\r?\n.*TextBox ZengetsuZandaka: 0\r?\n.*TextBox Karikata: 121,000\r?\n.*TextBox Kashikata: 0\r?\n"), result.Text)
+    End Sub
+
     <Theory>
-    <InlineData("mnuGtNikiHikakuShisanhyoOutput", "ZaiGtNikiHikakuShisanhyoOutputEditControl", "110,000")>
     <InlineData("mnuGtRengetsuTaishakuOutput", "ZaiGtRengetsuTaishakuOutputEditControl", "121,000")>
     <InlineData("mnuGtRengetsuSonnekiOutput", "ZaiGtRengetsuSonnekiOutputEditControl", "110,000")>
     Public Sub ComparisonAndMonthlyStatementsPrintAprilsAmounts(menuID As String, reportClass As String, amount As String)
