@@ -30,6 +30,7 @@ Public Class ZaiGtNikiHikakuShisanhyoOutputEdit
         Dim header As DataRow = customInfo.NikiHikakuShisanhyoOutputHeaderDs(customInfo.HairetsuNumber).Tables(0).Rows(0)
         AddHeaderText("txtKomonsakiName", Convert.ToString(header("KomonsakiName")) & "　" & Convert.ToString(header("ChohyoFukudai")))
         AddHeaderText("txtKikan", WarekiText(header("ShutsuryokuGengo"), header("ShutsuryokuYear"), header("ShutsuryokuTsuki")) & "　" & Convert.ToString(header("RuikeiKikan")) & "　（単位：" & Convert.ToString(header("KingakuTanni")) & "）")
+        SetColumnCaption("ZennenDogetsuZandaka", Convert.ToString(header("TitleDoKingaku")))
         Me.DataSource = customInfo.NikiHikakuShisanhyoOutputMeisaiDs(customInfo.HairetsuNumber).Tables(0)
     End Sub
 

@@ -134,6 +134,7 @@ Public Class J02GtOutputJobTests
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
         Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
         Assert.Matches(New Regex("TextBox KamokuName: 売上高\r?\n.*TextBox ZengetsuZandaka: 0\r?\n.*TextBox Karikata: 0\r?\n.*TextBox Kashikata: 110,000\r?\n"), result.Text)
+        Assert.Contains("前 期 同 月 残 高", result.Text)
         Assert.Matches(New Regex("TextBox KamokuName: 資産\r?\n.*TextBox ZengetsuZandaka: 0\r?\n.*TextBox Karikata: 121,000\r?\n.*TextBox Kashikata: 0\r?\n"), result.Text)
     End Sub
 
