@@ -1,16 +1,11 @@
 ' Written for this build: the template of dgdHeaderArea is the designer's .resx entry "dgdHeaderArea.Data",
 ' which the ElTabelle stand-in can't read. The grid is the heading over the error sections (no code reads
-' it): the eleven columns of two rows that each section's list binds (ZaiKcErrorCheckListControl.SetTemplate),
-' headed with the words of the fields bound there.
+' it): the eleven columns of two rows that each section's list binds (ZaiKcErrorCheckListControl.LayOutHeading).
 Partial Public Class frmZaiKcShohizeiErrorList
 
     ''' <summary>エラー一覧の見出しを11列2行で始めます</summary>
     Protected Overrides Sub OnLoad(ByVal e As EventArgs)
-        Me.dgdHeaderArea.Template.Cells.MaxColumns = ZaiKcErrorCheckListControl.Captions.Length
-        Me.dgdHeaderArea.Template.Cells.MaxRows = 2
-        For i As Integer = 0 To ZaiKcErrorCheckListControl.Captions.Length - 1
-            Me.dgdHeaderArea.ColumnHeaders(i).Caption = ZaiKcErrorCheckListControl.Captions(i)
-        Next
+        ZaiKcErrorCheckListControl.LayOutHeading(Me.dgdHeaderArea)
         MyBase.OnLoad(e)
     End Sub
 

@@ -164,7 +164,7 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
         Public Property SummaryRunning As SummaryRunning = SummaryRunning.None
         Public Property SummaryGroup As String = ""
 
-        ''' <summary>The value shown; OutputFormat applies to numbers and dates.</summary>
+        ''' <summary>The value shown; OutputFormat applies to numbers (also as text) and dates.</summary>
         Public Property Value As Object
             Get
                 Return m_Value
@@ -192,6 +192,9 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
                         OrElse TypeOf v Is Long OrElse TypeOf v Is Short OrElse TypeOf v Is Byte Then
                         Return Convert.ToDecimal(v).ToString(fmt)
                     End If
+                    ' a number held as text (a String column of the report's data) is formatted as that number
+                    Dim d As Decimal
+                    If TypeOf v Is String AndAlso Decimal.TryParse(DirectCast(v, String), Globalization.NumberStyles.Number, Globalization.CultureInfo.InvariantCulture, d) Then Return d.ToString(fmt)
                 Catch ex As FormatException
                 End Try
             End If

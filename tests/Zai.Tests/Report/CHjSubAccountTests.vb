@@ -136,7 +136,7 @@ Public Class CHjSubAccountTests
 
     ''' <summary>
     ''' mnuHjNenkanShukeiOutput (04-53, 当期 up to March, the account and its sub-account 1, typed, as both ends of the range): PDF, F9; the
-    ''' report carries the voucher's 54,321 on its day, and closing the screen leaves no error.
+    ''' report carries the voucher's 54,321 on its day in the period's second month (a String column, "#,###"), and closing the screen leaves no error.
     ''' </summary>
     <Fact>
     Public Sub NenkanShukeiPrintsTheDaysAmount()
@@ -153,7 +153,7 @@ Public Class CHjSubAccountTests
                                                                     frm.Controls.Find("txtOutputTitle", True).Single().Focus()
                                                                     Application.DoEvents()
                                                                 End Sub)
-                                  Assert.Contains("54,321", text)
+                                  Assert.Contains("TextBox HasseiGaku2: 54,321", text)
                               End Sub)
     End Sub
 

@@ -46,7 +46,7 @@ Public Class KcCheckJobTests
     ''' <summary>
     ''' 10-41 仕訳エラーチェック: a pattern as its setting screen stores it (amounts 100,000 to 999,999,999, the rest left as
     ''' the screen clears it), its 実行 clicked in the pattern grid (the cell then shows a tick), 当期 4/1 to 4/30 typed and F10 開始: the error list shows the
-    ''' April sale of 110,000 under the pattern (voucher number and amount), not the 50,000 one, and counts one voucher; its
+    ''' April sale of 110,000 under the pattern (voucher number and amount, with its separator), not the 50,000 one, and counts one voucher; its
     ''' F9 output dialog shows its guide text.
     ''' </summary>
     <Fact>
@@ -98,7 +98,7 @@ Public Class KcCheckJobTests
         End Try
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
         Assert.True(ticked, "the clicked 実行 cell doesn't show a tick")
-        Assert.Equal("高額 1: 901:110000", pattern & " " & total & ": " & String.Join(" ", rows))
+        Assert.Equal("高額 1: 901:110,000", pattern & " " & total & ": " & String.Join(" ", rows))
         Assert.Equal("仕訳エラーチェックリストを出力します。出力する帳表、出力の種類と、チェック期間・実施ユーザ名・実施日時を出力するかを選んでください。", guide)
     End Sub
 
