@@ -60,6 +60,16 @@ Imports Jalnorex.Ixvorio.Framework.Library.Attribute
         Return CType(Me.ParentForm, FormBase).BaseDesignMode()
     End Function
 
+    ''' <summary>
+    ''' Selects its first box only while this control is still its container's active control, as Windows does: the box's
+    ''' GotFocus may pass the focus on (Mono's ContainerControl.Select then selected the box a second time).
+    ''' </summary>
+    Protected Overrides Sub [Select](ByVal directed As Boolean, ByVal forward As Boolean)
+        Dim container As IContainerControl = If(Me.Parent Is Nothing, Nothing, Me.Parent.GetContainerControl())
+        If container IsNot Nothing Then container.ActiveControl = Me
+        If directed AndAlso (container Is Nothing OrElse container.ActiveControl Is Me) Then Me.SelectNextControl(Nothing, forward, True, True, False)
+    End Sub
+
     Private Sub SetGuidePositionID(ByVal TargetControl As Control)
         ' Each step prepends, so the ID reads outermost first: panel pnlA inside user control ucB
         ' gives "ucBpnlA". The walk stops at the first parent that is not a UserControl.

@@ -4,7 +4,7 @@ Imports GrapeCity.Win.Input
 Namespace Jalnorex.Ixvorio.Framework.UI
 
     ''' <summary>
-    ''' 入力欄に共通の処理:Enter/Tab/矢印キーで欄を抜けたとき(フォーカスが移った後)の KeyExit イベントとショートカット、
+    ''' 入力欄に共通の処理:Enter/Tab/矢印キーで欄を抜けるとき(検証の後、次の欄がフォーカスを得る前)の KeyExit イベントとショートカット、
     ''' フォーカス時の色、エラー表示。
     ''' </summary>
     Friend NotInheritable Class EditorSupport
@@ -145,12 +145,27 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Dim key As ExitKeys = EditorSupport.GetExitKey(keyData, Me.SelectionStart = 0 AndAlso Me.SelectionLength = 0,
                                                             Me.SelectionStart >= Me.TextLength, Me.Multiline)
             If key <> ExitKeys.None Then
+                m_ExitKey = key
                 EditorSupport.MoveFocus(Me, key, Shortcuts, keyData)
-                RaiseEvent KeyExit(Me, New KeyExitEventArgs(key))
+                RaiseKeyExit()
                 Return True
             End If
             Return MyBase.ProcessDialogKey(keyData)
         End Function
+
+        ''' <summary>The exit key moving the focus on: KeyExit comes as the box loses the focus (after its Validated, before the next box's GotFocus), else after the move</summary>
+        Private m_ExitKey As ExitKeys
+
+        Protected Overrides Sub OnLostFocus(e As EventArgs)
+            RaiseKeyExit()
+            MyBase.OnLostFocus(e)
+        End Sub
+
+        Private Sub RaiseKeyExit()
+            Dim key As ExitKeys = m_ExitKey
+            m_ExitKey = ExitKeys.None
+            If key <> ExitKeys.None Then RaiseEvent KeyExit(Me, New KeyExitEventArgs(key))
+        End Sub
 
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             Dim args As New TextChangingEventArgs(Me.Text)
@@ -510,13 +525,28 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                 Dim key As ExitKeys = EditorSupport.GetExitKey(keyData, False, False, False)
                 If key = ExitKeys.Up OrElse key = ExitKeys.Down Then key = ExitKeys.None
                 If key <> ExitKeys.None Then
+                    m_ExitKey = key
                     EditorSupport.MoveFocus(Me, key, Shortcuts, keyData)
-                    RaiseEvent KeyExit(Me, New KeyExitEventArgs(key))
+                    RaiseKeyExit()
                     Return True
                 End If
             End If
             Return MyBase.ProcessDialogKey(keyData)
         End Function
+
+        ''' <summary>The exit key moving the focus on (KeyExit comes as the box loses the focus, as the text editor's)</summary>
+        Private m_ExitKey As ExitKeys
+
+        Protected Overrides Sub OnLostFocus(e As EventArgs)
+            RaiseKeyExit()
+            MyBase.OnLostFocus(e)
+        End Sub
+
+        Private Sub RaiseKeyExit()
+            Dim key As ExitKeys = m_ExitKey
+            m_ExitKey = ExitKeys.None
+            If key <> ExitKeys.None Then RaiseEvent KeyExit(Me, New KeyExitEventArgs(key))
+        End Sub
 
         Protected Overrides Sub OnDropDown(e As EventArgs)
             If m_DropDown IsNot Nothing AndAlso Not m_DropDown.Enabled Then

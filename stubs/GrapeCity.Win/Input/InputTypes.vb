@@ -7,8 +7,9 @@ Namespace GrapeCity.Win.Input
         None = 0
         Enter
         ShiftEnter
-        Tab
-        ShiftTab
+        ' The forward exit by the Enter key: the journal's debit-side handlers name it Tab, its credit side Enter
+        Tab = [Enter]
+        ShiftTab = 4
         BackTab
         Up
         Down

@@ -54,9 +54,10 @@ Public Class J02SwJobTests
                                              If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then
                                                  ClickMonth(screen.Controls.Find("Button1", True).Single())
                                              End If
-                                             ' No., month, day, the debit account and its four tax fields, the credit account and its four, the
-                                             ' amount: each typed where the focus is, Enter to go on (the internal-transaction box is passed over).
-                                             typedInto = Keyboard(screen, "77~4~10~131~~~~~511~~~~~120000~")
+                                             ' No., month, day, the debit account, the credit account, the amount: each typed where the focus is,
+                                             ' Enter to go on (the internal-transaction box and the tax fields, which the seeded input settings
+                                             ' pass over, are passed over).
+                                             typedInto = Keyboard(screen, "77~4~10~131~511~120000~")
                                              typedTax = screen.Controls.Find("txtShohizeigaku", True).Single().Text
                                              BMenuJob.Press(screen, 10)
                                              ' The list's row of No. 77: accounts, amount, tax, and its third line's names and kinds (課区,
