@@ -322,10 +322,10 @@ Public Class ZaiFwConst
         HojoKamoku = 1
         ZaiFwShiwakeHojoGuide = 1
         Bumon = 2
-        InputKbn = 3
-        Shohizei = 4
-        Kaze = 5
-        SeikyuKbn = 6
+        InputKbn = 14
+        Shohizei = 15
+        Kaze = 16
+        SeikyuKbn = 17
         RensoTekiyo = 7
         KeyTekiyo = 8
         CodeTekiyo = 9
@@ -333,7 +333,8 @@ Public Class ZaiFwConst
         FurikaeJisho = 11
         Torihikisaki = 12
         ShiwakeStacker = 13
-        ' The consumption tax guide in its four modes (ShohizeiKbn 0 to 3).
+        ' The consumption tax guide in its four modes (ShohizeiKbn 0 to 3), which its four journal fields open (InputKbn to
+        ' SeikyuKbn above: input kind, tax rate, tax category, invoice kind).
         ShohizeiUchizei = 14
         ShohizeiSotozeiIriguchi = 15
         ShohizeiSotozeiDeguchi = 16

@@ -125,6 +125,7 @@ Inherits Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwImplantGuideBase
         Me.shtRensoTekiyo.ColumnHeaders.Highlight = False
         Me.shtRensoTekiyo.CustomToolTipInfo = ZaiFwImplantGuideTekiyo_Fill_Panel_CustomToolTipInfo
         Me.shtRensoTekiyo.Data = CType(resources.GetObject("shtRensoTekiyo.Data"), GrapeCity.Win.ElTabelle.TemplateData)
+        Me.SetRensoTekiyoTemplate()
         Me.shtRensoTekiyo.EditType = GrapeCity.Win.ElTabelle.EditType.ComboBox
         Me.shtRensoTekiyo.ExitOnArrows = True
         Me.shtRensoTekiyo.FocusBackColor = System.Drawing.Color.White

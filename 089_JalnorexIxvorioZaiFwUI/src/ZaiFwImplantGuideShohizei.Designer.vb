@@ -63,6 +63,7 @@ Partial Class ZaiFwImplantGuideShohizei
         Me.shtShohizei.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.shtShohizei.CustomToolTipInfo = SheetToolTipDataCollection1
         Me.shtShohizei.Data = CType(resources.GetObject("shtShohizei.Data"), GrapeCity.Win.ElTabelle.TemplateData)
+        Me.SetShohizeiTemplate()
         Me.shtShohizei.EditType = GrapeCity.Win.ElTabelle.EditType.ComboBoxEdit
         Me.shtShohizei.ExitOnArrows = True
         Me.shtShohizei.FocusBackColor = System.Drawing.Color.White

@@ -111,6 +111,53 @@ Public Class J02SwJobTests
     End Sub
 
     ''' <summary>
+    ''' 02-31 with the summary and tax guides switched on (the client's 機能選択 settings) and a summary of 売上高 (the test's
+    ''' own): a voucher typed key by key (No. 78, 4/10, 131 to 511, 120,000): at the debit side's tax rate the tax guide heads
+    ''' its columns in words over the input kinds, rates, tax categories and invoice kinds; at the summary the 連想摘要 guide
+    ''' heads its columns in words and lists the summary under 売上高 as 51. The voucher is not confirmed.
+    ''' </summary>
+    <Fact>
+    Public Sub GuidesHeadTheirColumnsAndListTheirRows()
+        Dim tax As String = Nothing, summary As String = Nothing, credit As String = Nothing
+        Dim firstRow = Function(screen As Form, name As String)
+                           Dim grid As Control = screen.Controls.Find(name, True).FirstOrDefault(Function(g) g.Visible)
+                           If grid Is Nothing Then Return name & " not shown"
+                           Dim view = BMenuJob.GridView(grid)
+                           If view.RowCount = 0 Then Return name & " empty"
+                           Return String.Join(",", view.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible AndAlso CStr(view(c.Index, 0).FormattedValue) <> "").
+                                                   Select(Function(c) c.HeaderText & "=" & CStr(view(c.Index, 0).FormattedValue)))
+                       End Function
+        Dim settings As Object()() = {({"M_ZaiBasicInfo", "TekiyoGuideDispKbn", 1}), ({"M_ZaiBasicInfo", "ShohizeiGuideDispKbn", 1})}
+        Db.Exec("INSERT INTO M_ZaiTekiyoRenso (JimushoID, NaibuID, KamokuNaibuID, RensoTekiyoNumber, UseCount, Tekiyo, Furigana, LastUpdateUserID, LastUpdateTime, TokureiName) VALUES ('0001', 1, 5, 1, 0, @p0, '', 'zai01', '2026-04-01', '')", "商品売上")
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            ClientSettings.Run(settings, Sub()
+                                             job.Run("mnuSwShiwakeInput", Sub(screen)
+                                                                              Dim selector = screen.Controls.Find("GetsujiSelector1", True).Single()
+                                                                              If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then
+                                                                                  ClickMonth(screen.Controls.Find("Button1", True).Single())
+                                                                              End If
+                                                                              Keyboard(screen, "78~4~10~131~~")
+                                                                              tax = firstRow(screen, "shtShohizei")
+                                                                              Keyboard(screen, "~~~511~~~~~120000~")
+                                                                              summary = firstRow(screen, "shtRensoTekiyo")
+                                                                              credit = String.Join("/", screen.Controls.Find("shtRensoTekiyo", True).Where(Function(g) g.Visible).Select(Function(g) g.Parent.Controls.Find("lblKashi", True).Single().Text))
+                                                                              screen.Close()
+                                                                              Application.DoEvents()
+                                                                          End Sub)
+                                         End Sub)
+        Finally
+            Db.Exec("DELETE FROM M_ZaiTekiyoRenso WHERE JimushoID = '0001' AND NaibuID = 1 AND Tekiyo = @p0", "商品売上")
+            Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND DenpyoNumber = 78")
+            Db.Exec("DELETE FROM T_FwkExclusion WHERE JimushoID = '0001' AND NaibuID = 1 AND DetailesFuncID = 'ZaiF'")
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("コード=0,入力区分=税外,コード=0,税率区分=0.00%,コード=0,課税区分=対象外,コード=0,請求書等有無区分=請求対象外", tax)
+        Assert.Equal("売上高", credit)
+        Assert.Equal("No.=51,摘要=商品売上", summary)
+    End Sub
+
+    ''' <summary>
     ''' Keys from the keyboard to the control that has the focus, as the message loop hands them on: digits as typed
     ''' characters, "~" as Enter. Returns the names of the fields that took the digits, in turn.
     ''' </summary>
