@@ -113,7 +113,7 @@ Public Class J02SwJobTests
 
     ''' <summary>
     ''' 02-31 with the summary and tax guides switched on (the client's 機能選択 settings) and a summary of 売上高 (the test's
-    ''' own): a voucher typed key by key (No. 78, 4/10, 131 to 511, 120,000): at the debit side's tax rate the tax guide heads
+    ''' own): a voucher typed key by key (No. 78, 4/10, 131 to 511, 120,000): at the debit side's 入力 box, clicked, the tax guide heads
     ''' its columns in words over the input kinds, rates, tax categories and invoice kinds; at the summary the 連想摘要 guide
     ''' heads its columns in words and lists the summary under 売上高 as 51. The voucher is not confirmed.
     ''' </summary>
@@ -138,9 +138,11 @@ Public Class J02SwJobTests
                                                                               If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then
                                                                                   ClickMonth(screen.Controls.Find("Button1", True).Single())
                                                                               End If
-                                                                              Keyboard(screen, "78~4~10~131~~")
+                                                                              Keyboard(screen, "78~4~10~131~")
+                                                                              screen.Controls.Find("uclKariInputKbn", True).Single().Select() ' the user clicks the passed-over 入力 box
+                                                                              Application.DoEvents()
                                                                               tax = firstRow(screen, "shtShohizei")
-                                                                              Keyboard(screen, "~~~511~~~~~120000~")
+                                                                              Keyboard(screen, "~511~120000~")
                                                                               summary = firstRow(screen, "shtRensoTekiyo")
                                                                               credit = String.Join("/", screen.Controls.Find("shtRensoTekiyo", True).Where(Function(g) g.Visible).Select(Function(g) g.Parent.Controls.Find("lblKashi", True).Single().Text))
                                                                               screen.Close()
