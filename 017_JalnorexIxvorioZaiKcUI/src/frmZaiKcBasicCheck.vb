@@ -10,7 +10,8 @@ Imports Jalnorex.Ixvorio.Zai.Ka.UI.ServiceGateway
 ''' 表示月(自～至)の表を一つの一覧に出します。表の数字は、その表の帳表を作るロジックが作るもの
 ''' (合計残高・二期比較の試算表は二期比較試算表、科目残高連月表は連続貸借対照表、予算比連月表・
 ''' 予算実績比較は予算管理表の明細)で、チェックの決まりは足しません。閉じるときは受け取った
-''' 保持データをそのまま返します(IsModified / ModifiedSerialNumber は開いた画面のまま)。
+''' 保持データをそのまま返します(IsModified / ModifiedSerialNumber は開いた画面のまま)。メニューから開かれたときは、
+''' メニューがこの画面に作った仕訳入力基本データを閉じるときに破棄します(他ユーザー更新の通知も終えます)。
 ''' </summary>
 Public Class frmZaiKcBasicCheck
 
@@ -18,6 +19,8 @@ Public Class frmZaiKcBasicCheck
     Private m_Holder As ZaiFwBasicCheckHolder
     ''' <summary>当期の月の区切り(月の名前に読みます)</summary>
     Private m_Tsukisu As CZaiTsukisuData
+    ''' <summary>メニューから開かれたか(検索期間のない保持データ)</summary>
+    Private m_FromMenu As Boolean
 
     Public Sub New()
         MyBase.New()
@@ -52,11 +55,17 @@ Public Class frmZaiKcBasicCheck
                 ShowCheck()
             Else
                 ' Opened from the menu: the columns of the whole year until a period is chosen.
+                m_FromMenu = True
                 FillSheet(CheckColumns(1, 12), New DataTable() {})
             End If
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面をロードするときにエラーが発生しました。", ex)
         End Try
+    End Sub
+
+    ''' <summary>メニューから開かれた画面は、メニューが作った仕訳入力基本データを破棄します(その通知の受信も止まります)</summary>
+    Private Sub frmZaiKcBasicCheck_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        If m_FromMenu Then ZaiFwUIUtil.ShiwakeInputBaseDataHolderDataDispose(TryCast(Me.DataHolder, ZaiFwShiwakeInputBaseDataHolder))
     End Sub
 
     Private Sub frmZaiKcBasicCheck_F9KeyDown() Handles Me.F9KeyDown
