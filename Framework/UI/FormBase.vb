@@ -313,10 +313,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Private Sub FocusActiveControl()
             If Me.IsDisposed OrElse Me.Disposing OrElse Me.IsClosed OrElse Not Me.Visible OrElse Not Me.Enabled Then Return
             If Application.OpenForms.Cast(Of Form)().Any(Function(f) f.Visible AndAlso f.ContainsFocus) Then Return
-            Dim target As Control = Me.ActiveControl
-            While TypeOf target Is ContainerControl AndAlso DirectCast(target, ContainerControl).ActiveControl IsNot Nothing
-                target = DirectCast(target, ContainerControl).ActiveControl
-            End While
+            Dim target As Control = UIUtil.InnermostActiveControl(Me.ActiveControl)
             If target IsNot Nothing AndAlso target.CanFocus Then target.Focus()
         End Sub
 

@@ -319,16 +319,21 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         ''' </summary>
         Public Shared Function ReturningFocus(ByVal show As Func(Of DialogResult)) As DialogResult
             Dim forms As Form() = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso Not f.IsDisposed).ToArray()
-            Dim focused As Control = If(forms.FirstOrDefault(Function(f) f.ContainsFocus), forms.LastOrDefault())
-            While TypeOf focused Is ContainerControl AndAlso DirectCast(focused, ContainerControl).ActiveControl IsNot Nothing
-                focused = DirectCast(focused, ContainerControl).ActiveControl
-            End While
+            Dim focused As Control = InnermostActiveControl(If(forms.FirstOrDefault(Function(f) f.ContainsFocus), forms.LastOrDefault()))
             Try
                 Return show()
             Finally
                 If focused IsNot Nothing AndAlso Not focused.IsDisposed AndAlso focused.CanFocus AndAlso
                    Not Application.OpenForms.Cast(Of Form)().Any(Function(f) f.ContainsFocus) Then focused.Focus()
             End Try
+        End Function
+
+        ''' <summary>The control itself or, where it is a container with an active control, the innermost active control down from it</summary>
+        Friend Shared Function InnermostActiveControl(ByVal control As Control) As Control
+            While TypeOf control Is ContainerControl AndAlso DirectCast(control, ContainerControl).ActiveControl IsNot Nothing
+                control = DirectCast(control, ContainerControl).ActiveControl
+            End While
+            Return control
         End Function
 
         Private Shared Function ToResult2(ByVal r As DialogResult) As MessageDialogResult2
