@@ -439,6 +439,19 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                 Return True
             End Get
         End Property
+        ''' <summary>
+        ''' Hidden, the dialog gives the focus back to its owner's active control if it has it: Mono's Form gives a form it
+        ''' shows the focus (ShowWithoutActivation or not) and leaves it on the hidden one, where the keys then went
+        ''' </summary>
+        Protected Overrides Sub SetVisibleCore(ByVal value As Boolean)
+            Dim had As Boolean = Not value AndAlso Me.ContainsFocus
+            MyBase.SetVisibleCore(value)
+            Dim active As Control = If(had, Me.Owner, Nothing)
+            While TypeOf active Is ContainerControl AndAlso DirectCast(active, ContainerControl).ActiveControl IsNot Nothing
+                active = DirectCast(active, ContainerControl).ActiveControl
+            End While
+            If active IsNot Nothing Then active.Focus()
+        End Sub
 
         Public Property Title As String
             Get

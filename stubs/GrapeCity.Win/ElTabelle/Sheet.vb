@@ -2021,7 +2021,7 @@ Namespace GrapeCity.Win.ElTabelle
             End Set
         End Property
 
-        Private Sub FillFromSource()
+        Private Sub FillFromSource(Optional ByVal following As Boolean = False)
             Dim view As System.Data.DataView = Nothing
             If TypeOf m_DataSource Is System.Data.DataView Then
                 view = DirectCast(m_DataSource, System.Data.DataView)
@@ -2044,7 +2044,9 @@ Namespace GrapeCity.Win.ElTabelle
             End If
             If view Is Nothing Then Return
             ClearCells()
-            m_MaxMRows = view.Count
+            ' following its records, the grid keeps the (blank) rows its caller added past them
+            m_MaxMRows = view.Count + If(following, Math.Max(0, m_MaxMRows - m_BoundCount), 0)
+            m_BoundCount = view.Count
             For i As Integer = 0 To view.Count - 1
                 FillRecord(view, i)
             Next
@@ -2052,6 +2054,7 @@ Namespace GrapeCity.Win.ElTabelle
         End Sub
 
         Private m_BoundView As System.Data.DataView
+        Private m_BoundCount As Integer
 
         Private Sub FillRecord(ByVal view As System.Data.DataView, ByVal i As Integer)
             ' a template that binds its cells by DataField shows those alone; one that binds none takes a cell per column
@@ -2072,7 +2075,7 @@ Namespace GrapeCity.Win.ElTabelle
         Private Sub BoundView_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
             If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded OrElse e.ListChangedType = System.ComponentModel.ListChangedType.ItemDeleted OrElse
                    e.ListChangedType = System.ComponentModel.ListChangedType.ItemMoved OrElse e.ListChangedType = System.ComponentModel.ListChangedType.Reset Then
-                FillFromSource()
+                FillFromSource(True)
             ElseIf e.ListChangedType = System.ComponentModel.ListChangedType.ItemChanged AndAlso Me.IsHandleCreated Then
                 ' once the change is over (a caller writing a row's cells back one by one keeps the ones not written yet)
                 Dim view As System.Data.DataView = m_BoundView, index As Integer = e.NewIndex

@@ -15,7 +15,7 @@ Public Class BBmHaifuritsuInputJobTests
 
     <Fact>
     Public Sub TypedBasisAndRateAreSaved()
-        Dim listed As String = Nothing, closed As Boolean
+        Dim listed As String = Nothing, shown As String = Nothing, closed As Boolean
         Dim basis As Object = Nothing, rate As Object = Nothing
         Dim job As New BMenuJob(Function(f) False)
         ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}},
@@ -25,19 +25,22 @@ Public Class BBmHaifuritsuInputJobTests
                     Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, @p0, 'T35', N'T35部門', '', '0', '0', '0', '0', 1)", Target)
                     Db.Exec("INSERT INTO M_ZaiBumonHaifuShukei (JimushoID, NaibuID, BumonNaibuID, HaihusakiBumonNaibuID, KyotsuhiBumon) VALUES ('0001', 1, @p0, @p1, '1')", Kyotsuhi, Target)
                     job.Run("mnuBmHaifuritsuInput", Sub(screen)
-                                                        Dim code As Control = screen.Controls.Find("uclBumonCode", True).Single()
-                                                        J02SwJobTests.TypeInto(code, "K35")
-                                                        PMsPage01JobTests.Validated(code)
+                                                        J02SwJobTests.Keyboard(screen, "K35~")
                                                         Dim sheet = DirectCast(screen.Controls.Find("shtBumonHaifuritsu", True).Single(), JalnorexSheetEx)
                                                         Dim row As Integer = Enumerable.Range(0, sheet.MaxRows).First(Function(r) sheet(0, r).Text = "741")
                                                         listed = sheet(1, row).Text & " " & sheet.ColumnHeaders(3, 2).Caption
-                                                        Dim view As DataGridView = sheet.Controls.OfType(Of DataGridView)().Single()
-                                                        For Each typed In {New With {.Column = 2, .Text = "1"}, New With {.Column = 3, .Text = "100"}}
-                                                            sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(typed.Column, row)
-                                                            sheet.EditState = True
-                                                            view.EditingControl.Text = typed.Text
-                                                            sheet.EditState = False
+                                                        ' the cell clicked, its keys typed where the keyboard is (the form holding the focus)
+                                                        For Each typed In {New With {.Column = 2, .Keys = "1~"}, New With {.Column = 3, .Keys = "100~"}}
+                                                            Dim view As DataGridView = BMenuJob.GridView(sheet)
+                                                            Dim cell As System.Drawing.Rectangle = view.GetCellDisplayRectangle(typed.Column, row, False)
+                                                            Dim at As New IntPtr((cell.Y + cell.Height \ 2) << 16 Or (cell.X + cell.Width \ 2))
+                                                            For Each msg As Integer In {&H201, &H202}
+                                                                GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view, New Object() {Message.Create(view.Handle, msg, New IntPtr(If(msg = &H201, 1, 0)), at)})
+                                                            Next
                                                             Application.DoEvents()
+                                                            Dim keyboard As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.ContainsFocus)
+                                                            If keyboard IsNot Nothing Then J02SwJobTests.Keyboard(keyboard, typed.Keys)
+                                                            shown &= sheet(typed.Column, row).Text & " "
                                                         Next
                                                         DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
                                                         Application.DoEvents()
@@ -54,6 +57,7 @@ Public Class BBmHaifuritsuInputJobTests
             End Sub)
         Assert.Empty(job.Errors)
         Assert.Equal("支払手数料 T35", listed)
+        Assert.Equal("1：配賦率指定 100.0 ", shown)
         Assert.True(closed)
         Assert.Equal("1", CStr(basis))
         Assert.Equal(1D, CDec(rate))

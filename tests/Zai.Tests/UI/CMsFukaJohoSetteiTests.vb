@@ -5,8 +5,8 @@ Imports Jalnorex.Ixvorio.Zai.Ms.UI.ServiceGateway
 ''' The additional information setting (003 frmZaiMsFukaJohoSettei, menu mnuMsFukaJohoSettei): with the
 ''' account breakdown chosen, 帳表別設定 asks to create the additional information first; answered Yes, the
 ''' statements open, and on the first one's 設定 an account code typed with the keys on a new line of its account
-''' list (frmZaiMsKamokuSettei) adds that account, its name shown; closed, the choice is saved in the basic
-''' information and the account with the statement.
+''' list (frmZaiMsKamokuSettei) adds that account, its name shown, the list still a page of (blank) lines; closed, the
+''' choice is saved in the basic information and the account with the statement.
 ''' </summary>
 <Collection("Database")>
 Public Class CMsFukaJohoSetteiTests
@@ -15,7 +15,7 @@ Public Class CMsFukaJohoSetteiTests
     Public Sub ChoosingTheBreakdownAskedYesSavesTheChoice()
         Dim context = Program.CreateMenu().UserContext
         Try
-            Dim closed As Boolean = False, shown As String = Nothing, added As String() = Nothing
+            Dim closed As Boolean = False, shown As String = Nothing, added As String() = Nothing, lines As Integer
             Dim button = Function(f As Form, name As String) DirectCast(f.Controls.Find(name, True).Single(), Button)
             Dim job As New BMenuJob(Function(f)
                                         Select Case f.Name
@@ -39,6 +39,7 @@ Public Class CMsFukaJohoSetteiTests
                                                 Dim seen = Function(g As Control, row As Integer) String.Join("|", BMenuJob.GridView(g).Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText & "=" & Convert.ToString(BMenuJob.GridView(g)(c.Index, row).FormattedValue)))
                                                 shown = seen(list, 1)
                                                 added = {seen(f.Controls.Find("dgdKanjoKamokuList", True).Single(), 1), seen(list, 0)}
+                                                lines = BMenuJob.GridView(list).RowCount
                                                 button(f, "btnEntry").PerformClick()
                                                 Return True
                                         End Select
@@ -60,6 +61,7 @@ Public Class CMsFukaJohoSetteiTests
             Assert.True(saved.ZaiBasicInfoData.M_ZaiBasicInfo(0).UchiwakeshoShiyoKbn)
             Assert.Equal("科目コード=135|表示名称=売掛金", shown)
             Assert.Equal(added(0), added(1))
+            Assert.True(lines >= 16, "the list kept " & lines & " lines, not its page of blank ones")
             Assert.Equal(1, saved.ZaiFukaInfoKamokuSetteiData.C_ZaiFukaInfoKamokuSettei.Select("KamokuCode = 135 AND ShiyoKbn = '1'").Length)
         Finally
             Dim data = New ZaiMsFukaJohoSetteiBusinessLogicGW().GetData(context)
