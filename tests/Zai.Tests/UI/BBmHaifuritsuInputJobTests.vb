@@ -3,9 +3,10 @@ Imports Jalnorex.Ixvorio.Framework.UI
 ''' <summary>
 ''' The allocation rates of 060 (05-35 mnuBmHaifuritsuInput, frmZaiBmHaifuritsuInput), offered with the client's department
 ''' management on: the common-cost department's code typed lists the accounts with a column per allocation target; on
-''' 支払手数料's row the basis typed as 1 (配賦率指定) and 100 (%) typed for the target are saved by 確認, which closes the
-''' screen (M_ZaiHaifuKijun, M_ZaiBumonHaifuritsu 1.0000). The departments, their link (as 05-32 writes it) and the rows
-''' saved are the test's own and removed at the end.
+''' 支払手数料's row the basis typed as 1 (配賦率指定) and 100 (%) typed for the target (each cell clicked, its keys typed)
+''' are saved by 確認, which closes the screen (M_ZaiHaifuKijun, M_ZaiBumonHaifuritsu 1.0000); pressed open again, the row
+''' shows them and 確認 closes it. The departments, their link (as 05-32 writes it) and the rows saved are the test's own
+''' and removed at the end.
 ''' </summary>
 <Collection("Database")>
 Public Class BBmHaifuritsuInputJobTests
@@ -15,7 +16,7 @@ Public Class BBmHaifuritsuInputJobTests
 
     <Fact>
     Public Sub TypedBasisAndRateAreSaved()
-        Dim listed As String = Nothing, shown As String = Nothing, closed As Boolean
+        Dim listed As String = Nothing, shown As String = Nothing, reopened As String = Nothing, closed As Boolean
         Dim basis As Object = Nothing, rate As Object = Nothing
         Dim job As New BMenuJob(Function(f) False)
         ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}},
@@ -46,6 +47,16 @@ Public Class BBmHaifuritsuInputJobTests
                                                         Application.DoEvents()
                                                         closed = screen.IsDisposed OrElse Not screen.Visible
                                                     End Sub)
+                    ' pressed open again: the row shows what was saved, and 確認 closes the screen (the rate read as 100 %)
+                    job.Run("mnuBmHaifuritsuInput", Sub(screen)
+                                                        J02SwJobTests.Keyboard(screen, "K35~")
+                                                        Dim sheet = DirectCast(screen.Controls.Find("shtBumonHaifuritsu", True).Single(), JalnorexSheetEx)
+                                                        Dim row As Integer = Enumerable.Range(0, sheet.MaxRows).First(Function(r) sheet(0, r).Text = "741")
+                                                        reopened = sheet(2, row).Text & " " & CDec(sheet(3, row).Text).ToString("0.#")
+                                                        DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                                        Application.DoEvents()
+                                                        closed = closed AndAlso (screen.IsDisposed OrElse Not screen.Visible)
+                                                    End Sub)
                     basis = Db.Scalar("SELECT HaifuKijunCode FROM M_ZaiHaifuKijun WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0 AND KamokuNaibuID = 7", Kyotsuhi)
                     rate = Db.Scalar("SELECT Haifuritsu FROM M_ZaiBumonHaifuritsu WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0 AND KamokuNaibuID = 7 AND HaihusakiBumonNaibuID = @p1", Kyotsuhi, Target)
                 Finally
@@ -58,6 +69,8 @@ Public Class BBmHaifuritsuInputJobTests
         Assert.Empty(job.Errors)
         Assert.Equal("支払手数料 T35", listed)
         Assert.Equal("1：配賦率指定 100.0 ", shown)
+        Assert.Equal("1：配賦率指定 100", reopened)
+        Assert.DoesNotContain(job.Messages, Function(m) m.Contains("100%"))
         Assert.True(closed)
         Assert.Equal("1", CStr(basis))
         Assert.Equal(1D, CDec(rate))
