@@ -446,10 +446,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Protected Overrides Sub SetVisibleCore(ByVal value As Boolean)
             Dim had As Boolean = Not value AndAlso Me.ContainsFocus
             MyBase.SetVisibleCore(value)
-            Dim active As Control = If(had, Me.Owner, Nothing)
-            While TypeOf active Is ContainerControl AndAlso DirectCast(active, ContainerControl).ActiveControl IsNot Nothing
-                active = DirectCast(active, ContainerControl).ActiveControl
-            End While
+            Dim active As Control = UIUtil.InnermostActiveControl(If(had, Me.Owner, Nothing))
             If active IsNot Nothing Then active.Focus()
         End Sub
 
