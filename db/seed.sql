@@ -1577,6 +1577,19 @@ INSERT INTO M_ZaiChohyoHyoKbn (JimushoID, ChohyoNumber, HyoKbn, HyoKbnName, Last
 INSERT INTO M_ZaiChohyoHyoKbn (JimushoID, ChohyoNumber, HyoKbn, HyoKbnName, LastUpdateUserID, LastUpdateTime) VALUES
        (N'0001', 1, N'4', N'販管費の内訳', N'zai01', N'2026-04-01'),
        (N'0001', 1, N'5', N'製造原価報告書', N'zai01', N'2026-04-01');
+-- The tables of the reports whose number 13-61 fixes (019 frmZaiSpShosaiOutputSetteiInput: 10 営業収支表, 12 限界利益推移表,
+-- 14 部門別業績評価表): their 設定 hides every tab of a report with no table, and the last tab hidden leaves none selected,
+-- which its SelectedTabChanged reads (.3.vb). Named as their logic reads them: 10 (046 ZaiGtEigyoShushihyoOutputCreateLogic)
+-- income and expense tables 1 and 2, the assets and liabilities tables 3 and 4 of its second sheet; 12 (024
+-- ZaiFw2VChohyoOrderExDac, 026 ZaiKb*GenkaiRiekiOutputCreateLogic) and 14 (087 ZaiBmGyosekiHyokaOutputCreateLogic) read their
+-- lines by number alone: one table each. Their lines are a user's setting (none seeded)
+INSERT INTO M_ZaiChohyoHyoKbn (JimushoID, ChohyoNumber, HyoKbn, HyoKbnName, LastUpdateUserID, LastUpdateTime) VALUES
+       (N'0001', 10, N'1', N'収入', N'zai01', N'2026-04-01'),
+       (N'0001', 10, N'2', N'費用', N'zai01', N'2026-04-01'),
+       (N'0001', 10, N'3', N'資産', N'zai01', N'2026-04-01'),
+       (N'0001', 10, N'4', N'負債', N'zai01', N'2026-04-01'),
+       (N'0001', 12, N'1', N'限界利益推移表', N'zai01', N'2026-04-01'),
+       (N'0001', 14, N'1', N'部門別業績評価表', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
   VALUES (N'0001', 1, 1, 5, 1, 0, N'0', N'P', N'0', N'0', N'0', N'0', N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)

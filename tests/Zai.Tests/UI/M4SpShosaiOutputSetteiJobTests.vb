@@ -6,7 +6,7 @@ Imports Jalnorex.Ixvorio.Framework.UI
 ''' <summary>
 ''' The detailed-output settings job of 019 (mnuSpShosaiOutputSetteiInput, frmZaiSpShosaiOutputSetteiInput): opened by
 ''' its menu button it lists the office's reports (決算書, 試算表, and those whose number the code fixes: 営業収支表, 限界利益推移表,
-''' 部門別業績評価表) with their 設定 buttons; the manufacturing-cost statement
+''' 部門別業績評価表) with their 設定 buttons, and those three reports' 設定 open showing their tables as tabs; the manufacturing-cost statement
 ''' title typed and the minus-sign option chosen, F10 (to 確認) and 確認 save them, and the screen opened again shows them.
 ''' The two stored values are put back at the end.
 ''' </summary>
@@ -18,14 +18,23 @@ Public Class M4SpShosaiOutputSetteiJobTests
         Dim listed As String = Nothing, shown As String = Nothing, focused As String = Nothing
         Dim minusShown As Boolean
         Dim errors As New List(Of String)()
+        Dim tabs As New List(Of String)()
         Using con As SqlConnection = Connection.Create("Pap05DB")
             con.Open()
             Dim before As Object() = Read(con)
             Try
-                Dim job As New BMenuJob(Function(f) False)
+                Dim job As New BMenuJob(Function(f)
+                                            If f.Name <> "frmZaiSpChohyobetsuSettei" Then Return False
+                                            tabs.Add(String.Join("|", f.Controls.Find("mstHyoKbnName", True).Single().Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.OfType(Of Button)()).Select(Function(b) b.Text)))
+                                            f.Close()
+                                            Return True
+                                        End Function)
                 job.Run("mnuSpShosaiOutputSetteiInput", Sub(screen)
                                                            Dim sheet As Sheet = DirectCast(screen.Controls.Find("shtChohyoBetuSetteiInfo", True).Single(), Sheet)
                                                            listed = String.Join("|", Enumerable.Range(0, 6).Select(Function(r) sheet(1, r).Text))
+                                                           For row As Integer = 2 To 4
+                                                               BMenuJob.Click(sheet, 2, row)
+                                                           Next
                                                            DirectCast(screen.Controls.Find("txtShosaiSeizogenkaHyodai", True).Single(), JalnorexTextEditor).Text = "M4製造原価報告書"
                                                            DirectCast(screen.Controls.Find("optShosaiFugoKbn0", True).Single(), RadioButton).Checked = True
                                                            BMenuJob.Press(screen, 10)
@@ -38,6 +47,7 @@ Public Class M4SpShosaiOutputSetteiJobTests
                                                            minusShown = DirectCast(again.Controls.Find("optShosaiFugoKbn0", True).Single(), RadioButton).Checked
                                                        End Sub)
                 errors.AddRange(job.Errors)
+                errors.AddRange(job.Messages.Where(Function(m) m.Contains("エラー")))
             Finally
                 Restore(con, before)
             End Try
@@ -46,6 +56,7 @@ Public Class M4SpShosaiOutputSetteiJobTests
         End Using
         Assert.True(errors.Count = 0, String.Join(Environment.NewLine, errors))
         Assert.Equal("決算書|試算表|営業収支表|限界利益推移表|部門別業績評価表|", listed)
+        Assert.Equal({"1.収入|2.費用|3.資産|4.負債", "1.限界利益推移表", "1.部門別業績評価表"}, tabs)
         Assert.Equal("btnBaseAffirmation", focused)
         Assert.Equal("M4製造原価報告書", shown)
         Assert.True(minusShown, "the minus-sign option is not shown chosen")
