@@ -143,7 +143,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
         Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
             Dim key As ExitKeys = EditorSupport.GetExitKey(keyData, Me.SelectionStart = 0 AndAlso Me.SelectionLength = 0,
-                                                            Me.SelectionStart >= Me.TextLength, Me.Multiline)
+                                                            Me.SelectionStart >= Me.TextLength,
+                                                            Me.Multiline AndAlso (Shortcuts Is Nothing OrElse Shortcuts.GetAction(keyData) = KeyActions.None))
             If key <> ExitKeys.None Then
                 EditorSupport.MoveFocus(Me, key, Shortcuts, keyData)
                 RaiseEvent KeyExit(Me, New KeyExitEventArgs(key))

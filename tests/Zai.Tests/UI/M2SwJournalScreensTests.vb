@@ -18,22 +18,22 @@ Public Class M2SwJournalScreensTests
     Private Shared ReadOnly JournalStyle As Object()() = {New Object() {"M_ZaiBasicInfo", "ShiwakeInputStyleKbn", "0"}}
 
     ''' <summary>
-    ''' 入力形態 > 出納帳: cash book 111 with May chosen, a receipt of 8,888 from 売上高 typed and confirmed is written when
+    ''' 入力形態 > 出納帳: cash book 111 with May chosen, a receipt of 8,888 from 売上高 typed with Enter through the line (the
+    ''' seeded input settings pass over the tax fields; Enter leaves the 摘要) and confirmed is written when
     ''' the book closes, and the journal button opens the book again (the style is remembered) showing it with its balance:
     ''' 8,888 and its 10% tax of 889, which the client keeps in the voucher (ZeinukiOmitZeiShiwakeKbn).
     ''' </summary>
     <Fact>
     Public Sub TheCashBookSavesAVoucherAndShowsItAgain()
-        Dim balance As Object = Nothing
+        Dim balance As Object = Nothing, typedInto As String = Nothing
         Dim job As New BMenuJob(Function(f) False)
         Try
             ClientSettings.Run(JournalStyle, Sub() job.Run("mnuSwShiwakeInput", Sub(journal)
                 Dim book As Form = PressMenu(journal, "mnuSwSuitochoInputItem")
                 ChooseCashBook(book)
-                For Each typed In {({"txtDenpyoNumber", "88"}), ({"txtDenpyoDateMonth", "5"}), ({"txtDenpyoDateDay", "12"}),
-                                   ({"uclAitekataKamokuCode", "511"}), ({"txtNyukingaku", "8888"})}
-                    TypeInto(Field(Of Control)(book, typed(0)), typed(1))
-                Next
+                Field(Of Control)(book, "txtDenpyoNumber").Focus()
+                Application.DoEvents()
+                typedInto = J02SwJobTests.Keyboard(book, "88~5~12~511~~~~~~~8888~")
                 Field(Of Control)(book, "uclTekiyo").Focus()
                 Application.DoEvents()
                 Field(Of Button)(book, "btnBaseAffirmation").PerformClick()
@@ -46,6 +46,7 @@ Public Class M2SwJournalScreensTests
                     Where(Function(r) Object.Equals(r("NyukinKingaku"), 8888D)).Select(Function(r) r("GenzaiZandaka")).FirstOrDefault()
             End Sub))
             Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+            Assert.Equal("txtDenpyoNumber txtDenpyoDateMonth txtDenpyoDateDay uclAitekataKamokuCode txtNyukingaku", typedInto)
             Assert.Equal({New Date(2026, 5, 12), 1, 5}, Voucher("SELECT DenpyoDate, KariKamokuNaibuID, KashiKamokuNaibuID FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND Kingaku = 8888"))
             Assert.Equal(9777D, CDec(balance))
         Finally
