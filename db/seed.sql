@@ -553,12 +553,14 @@ INSERT INTO M_ZaiKoteihiHiritsu (JimushoID, NaibuID, KamokuCode, HyojiName, KiKb
 INSERT INTO M_ZaiKoteihiHiritsu (JimushoID, NaibuID, KamokuCode, HyojiName, KiKbn, KoteihiHiritsu, KamokuNaibuID, ShiyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 611, N'仕入高', N'5', 0, 6, N'1', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKoteihiHiritsu (JimushoID, NaibuID, KamokuCode, HyojiName, KiKbn, KoteihiHiritsu, KamokuNaibuID, ShiyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 741, N'支払手数料', N'5', 0, 7, N'1', N'zai01', N'2026-04-01');
 
--- the client's journal input settings (083 journal screens read row 0): every field plain input, "0" as the settings
--- screens write it (083 frmZaiSwFurikaeDenpyoInputSettei.2.vb:410-415), no automatic voucher numbering; but the
--- single-entry (Tanitsu) fields of 02-31 as its 入力項目設定 sets them back to their initial values (初期値へ戻す,
--- frmZaiSwZaimu2InputSettei.3.vb btnClear_Click, stored by .4.vb SetInputSetteiData): the month copied from the
--- previous voucher ("1"), the internal-transaction box, the tax fields, sticky note and check mark passed over ("2")
-INSERT INTO M_ZaiInputSettei (JimushoID, NaibuID, TanitsuKariZeiritsuKbnInputSettei, TanitsuKariKazeiKbnInputSettei, TanitsuKashiZeiritsuKbnInputSettei, TanitsuKashiKazeiKbnInputSettei, TanitsuDenpyoNumberInputSettei, TanitsuMonthInputSettei, TanitsuDayInputSettei, TanitsuNaibuTorihikiInputSettei, TanitsuKariKamokuInputSettei, TanitsuKariHojoInputSettei, TanitsuKashiKamokuInputSettei, TanitsuKashiHojoInputSettei, TanitsuKariBumonInputSettei, TanitsuKashiBumonInputSettei, TanitsuKariInputKbnInputSettei, TanitsuKariSeikyuKbnInputSettei, TanitsuKashiInputKbnInputSettei, TanitsuKashiSeikyuKbnInputSettei, TanitsuTekiyoInputSettei, TanitsuFusenInputSettei, TanitsuKakuninMarkInputSettei, SuitochoAiteZeiritsuKbnInputSettei, SuitochoAiteKazeiKbnInputSettei, SuitochoDenpyoNumberInputSettei, SuitochoDayInputSettei, SuitochoNaibuTorihikiInputSettei, SuitochoAiteKamokuInputSettei, SuitochoAiteHojoInputSettei, SuitochoAiteBumonInputSettei, SuitochoAiteInputKbnInputSettei, SuitochoAiteSeikyuKbnInputSettei, SuitochoTekiyoInputSettei, SuitochoFusenInputSettei, SuitochoKakuninMarkInputSettei, FukugoDenpyoNumberInputSettei, FukugoMonthInputSettei, FukugoDayInputSettei, FukugoNaibuTorihikiInputSettei, FukugoZeiritsuKbnInputSettei, FukugoKazeiKbnInputSettei, FukugoTekiyoInputSettei, FukugoInputKbnInputSettei, FukugoSeikyuKbnInputSettei, FukugoKakuchoTekiyoInputSettei, FukugoFusenInputSettei, FukugoKakuninMarkInputSettei, TanitsuKakuchoTekiyoInputSettei, SuitochoMonthInputSettei, SuitochoKakuchoTekiyoInputSettei, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'2', N'2', N'2', N'2', N'0', N'1', N'0', N'2', N'0', N'0', N'0', N'0', N'0', N'0', N'2', N'2', N'2', N'2', N'0', N'2', N'2', N'0', N'0', N'0', N'0', N'0', N'0', N'0', N'0', N'0', N'0', N'0', N'0', N'0', N'0', N'0', N'0', N'0', N'0', N'0', N'0', N'0', N'0', N'0', N'0', N'0', N'0', N'0', N'0', N'zai01', N'2026-04-01');
+-- the client's journal input settings (083 journal screens read row 0): the fields of each input screen as its own
+-- 入力項目設定 sets them back to their initial values (初期値へ戻す): the single-entry (Tanitsu) fields of 02-31
+-- (frmZaiSwZaimu2InputSettei.3.vb btnClear_Click, stored by .4.vb SetInputSetteiData), the cash book's (Suitocho,
+-- frmZaiSwSuitochoInputSettei.2.vb btnClear_Click, .3.vb SetInputSetteiData) and the compound voucher's (Fukugo,
+-- frmZaiSwFurikaeDenpyoInputSettei.2.vb btnClear_Click, SaveData): the month copied from the previous voucher ("1"), the
+-- internal-transaction box, the tax fields, sticky note and check mark passed over ("2"), the others typed ("0"); the
+-- voucher number, which none of them resets, typed ("0": no automatic numbering)
+INSERT INTO M_ZaiInputSettei (JimushoID, NaibuID, TanitsuKariZeiritsuKbnInputSettei, TanitsuKariKazeiKbnInputSettei, TanitsuKashiZeiritsuKbnInputSettei, TanitsuKashiKazeiKbnInputSettei, TanitsuDenpyoNumberInputSettei, TanitsuMonthInputSettei, TanitsuDayInputSettei, TanitsuNaibuTorihikiInputSettei, TanitsuKariKamokuInputSettei, TanitsuKariHojoInputSettei, TanitsuKashiKamokuInputSettei, TanitsuKashiHojoInputSettei, TanitsuKariBumonInputSettei, TanitsuKashiBumonInputSettei, TanitsuKariInputKbnInputSettei, TanitsuKariSeikyuKbnInputSettei, TanitsuKashiInputKbnInputSettei, TanitsuKashiSeikyuKbnInputSettei, TanitsuTekiyoInputSettei, TanitsuFusenInputSettei, TanitsuKakuninMarkInputSettei, SuitochoAiteZeiritsuKbnInputSettei, SuitochoAiteKazeiKbnInputSettei, SuitochoDenpyoNumberInputSettei, SuitochoDayInputSettei, SuitochoNaibuTorihikiInputSettei, SuitochoAiteKamokuInputSettei, SuitochoAiteHojoInputSettei, SuitochoAiteBumonInputSettei, SuitochoAiteInputKbnInputSettei, SuitochoAiteSeikyuKbnInputSettei, SuitochoTekiyoInputSettei, SuitochoFusenInputSettei, SuitochoKakuninMarkInputSettei, FukugoDenpyoNumberInputSettei, FukugoMonthInputSettei, FukugoDayInputSettei, FukugoNaibuTorihikiInputSettei, FukugoZeiritsuKbnInputSettei, FukugoKazeiKbnInputSettei, FukugoTekiyoInputSettei, FukugoInputKbnInputSettei, FukugoSeikyuKbnInputSettei, FukugoKakuchoTekiyoInputSettei, FukugoFusenInputSettei, FukugoKakuninMarkInputSettei, TanitsuKakuchoTekiyoInputSettei, SuitochoMonthInputSettei, SuitochoKakuchoTekiyoInputSettei, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'2', N'2', N'2', N'2', N'0', N'1', N'0', N'2', N'0', N'0', N'0', N'0', N'0', N'0', N'2', N'2', N'2', N'2', N'0', N'2', N'2', N'2', N'2', N'0', N'0', N'2', N'0', N'0', N'0', N'2', N'2', N'0', N'2', N'2', N'0', N'1', N'0', N'2', N'2', N'2', N'0', N'2', N'2', N'0', N'2', N'2', N'0', N'1', N'0', N'zai01', N'2026-04-01');
 
 -- The cash-flow statement the CF account re-quote (08-43, ZaiCf*Dac.InsertInfoFromGenpon) copies for the account system 1, and
 -- the client's copy of it: operating receipts and payments quoted from the seeded accounts (sales' credits, purchases' and
@@ -1581,6 +1583,19 @@ INSERT INTO M_ZaiChohyoHyoKbn (JimushoID, ChohyoNumber, HyoKbn, HyoKbnName, Last
 INSERT INTO M_ZaiChohyoHyoKbn (JimushoID, ChohyoNumber, HyoKbn, HyoKbnName, LastUpdateUserID, LastUpdateTime) VALUES
        (N'0001', 1, N'4', N'販管費の内訳', N'zai01', N'2026-04-01'),
        (N'0001', 1, N'5', N'製造原価報告書', N'zai01', N'2026-04-01');
+-- The tables of the reports whose number 13-61 fixes (019 frmZaiSpShosaiOutputSetteiInput: 10 営業収支表, 12 限界利益推移表,
+-- 14 部門別業績評価表): their 設定 hides every tab of a report with no table, and the last tab hidden leaves none selected,
+-- which its SelectedTabChanged reads (.3.vb). Named as their logic reads them: 10 (046 ZaiGtEigyoShushihyoOutputCreateLogic)
+-- income and expense tables 1 and 2, the assets and liabilities tables 3 and 4 of its second sheet; 12 (024
+-- ZaiFw2VChohyoOrderExDac, 026 ZaiKb*GenkaiRiekiOutputCreateLogic) and 14 (087 ZaiBmGyosekiHyokaOutputCreateLogic) read their
+-- lines by number alone: one table each. Their lines are a user's setting (none seeded)
+INSERT INTO M_ZaiChohyoHyoKbn (JimushoID, ChohyoNumber, HyoKbn, HyoKbnName, LastUpdateUserID, LastUpdateTime) VALUES
+       (N'0001', 10, N'1', N'収入', N'zai01', N'2026-04-01'),
+       (N'0001', 10, N'2', N'費用', N'zai01', N'2026-04-01'),
+       (N'0001', 10, N'3', N'資産', N'zai01', N'2026-04-01'),
+       (N'0001', 10, N'4', N'負債', N'zai01', N'2026-04-01'),
+       (N'0001', 12, N'1', N'限界利益推移表', N'zai01', N'2026-04-01'),
+       (N'0001', 14, N'1', N'部門別業績評価表', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
   VALUES (N'0001', 1, 1, 5, 1, 0, N'0', N'P', N'0', N'0', N'0', N'0', N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
