@@ -18,8 +18,8 @@ Public Class M2SwJournalScreensTests
     Private Shared ReadOnly JournalStyle As Object()() = {New Object() {"M_ZaiBasicInfo", "ShiwakeInputStyleKbn", "0"}}
 
     ''' <summary>
-    ''' 入力形態 > 出納帳: cash book 111 with May chosen, a receipt of 8,888 from 売上高 typed with Enter through the line (the
-    ''' seeded input settings pass over the tax fields; Enter leaves the 摘要) and confirmed is written when
+    ''' 入力形態 > 出納帳: cash book 111 with May chosen, a receipt of 8,888 from 売上高 typed with Enter through each field of
+    ''' the line (the seeded input settings stop at every field; Enter leaves the 摘要) and confirmed is written when
     ''' the book closes, and the journal button opens the book again (the style is remembered) showing it with its balance:
     ''' 8,888 and its 10% tax of 889, which the client keeps in the voucher (ZeinukiOmitZeiShiwakeKbn).
     ''' </summary>
@@ -33,7 +33,7 @@ Public Class M2SwJournalScreensTests
                 ChooseCashBook(book)
                 Field(Of Control)(book, "txtDenpyoNumber").Focus()
                 Application.DoEvents()
-                typedInto = J02SwJobTests.Keyboard(book, "88~5~12~511~~~~~~~8888~")
+                typedInto = J02SwJobTests.Keyboard(book, "88~5~12~~511~~~~~~~8888~")
                 Field(Of Control)(book, "uclTekiyo").Focus()
                 Application.DoEvents()
                 Field(Of Button)(book, "btnBaseAffirmation").PerformClick()
