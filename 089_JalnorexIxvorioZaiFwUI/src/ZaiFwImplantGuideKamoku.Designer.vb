@@ -142,6 +142,7 @@ Partial Class ZaiFwImplantGuideKamoku
         Me.shtKamoku.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.shtKamoku.CustomToolTipInfo = SheetToolTipDataCollection1
         Me.shtKamoku.Data = CType(resources.GetObject("shtKamoku.Data"), GrapeCity.Win.ElTabelle.TemplateData)
+        Me.SetKamokuTemplate()
         Me.shtKamoku.EditType = GrapeCity.Win.ElTabelle.EditType.Standard
         Me.shtKamoku.ExitOnArrows = True
         Me.shtKamoku.FocusBackColor = System.Drawing.Color.White

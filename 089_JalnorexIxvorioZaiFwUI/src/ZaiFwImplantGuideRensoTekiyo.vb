@@ -284,9 +284,9 @@ Public Class ZaiFwImplantGuideRensoTekiyo
         If (Not Me.TargetControl Is Nothing) Then
 
             ' Each entry spans ColCount sheet columns, so this maps any clicked column to the
-            ' RensoTekiyoNumber column of its block. For example, column 7 gives 7 \ 5 * 5 + 4 =
+            ' RensoTekiyoNumber column of its block. For example, column 7 gives (7 \ 5) * 5 + 4 =
             ' 9. iCol - 4 is then the block's number column.
-            Dim iCol As Integer = CInt(e.Position.Column \ ColCount * ColCount + ColCount - 1)
+            Dim iCol As Integer = CInt((e.Position.Column \ ColCount) * ColCount + ColCount - 1)
             Dim Selobj As Object, iTargetCol As Integer
 
             '帳簿のみ保存の特例

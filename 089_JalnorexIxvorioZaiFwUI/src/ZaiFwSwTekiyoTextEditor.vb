@@ -73,12 +73,15 @@ Public Class ZaiFwSwTekiyoTextEditor
 
     Private Sub ZaiFwSwTekiyoTextEditor_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Leave
         ' Moving focus into one of these three guide lists keeps them bound to this box; leaving
-        ' for anything else unbinds them.
-        If Not m_ParentForm.RensoTekiyoGuide.ContainsFocus And Not m_ParentForm.KeyTekiyoGuide.ContainsFocus And Not m_ParentForm.CodeTekiyoGuide.ContainsFocus Then
-            m_ParentForm.RensoTekiyoGuide.TargetControl = Nothing
-            m_ParentForm.KeyTekiyoGuide.TargetControl = Nothing
-            m_ParentForm.CodeTekiyoGuide.TargetControl = Nothing
-        End If
+        ' for anything else unbinds them. Mono raises Leave before the focus has moved (a click
+        ' into a guide's list then read as leaving for elsewhere), so this is asked once it has.
+        Me.BeginInvoke(New MethodInvoker(Sub()
+                                             If Not m_ParentForm.RensoTekiyoGuide.ContainsFocus And Not m_ParentForm.KeyTekiyoGuide.ContainsFocus And Not m_ParentForm.CodeTekiyoGuide.ContainsFocus Then
+                                                 m_ParentForm.RensoTekiyoGuide.TargetControl = Nothing
+                                                 m_ParentForm.KeyTekiyoGuide.TargetControl = Nothing
+                                                 m_ParentForm.CodeTekiyoGuide.TargetControl = Nothing
+                                             End If
+                                         End Sub))
     End Sub
 
 #End Region

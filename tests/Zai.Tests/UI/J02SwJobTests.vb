@@ -113,21 +113,14 @@ Public Class J02SwJobTests
 
     ''' <summary>
     ''' 02-31 with the summary and tax guides switched on (the client's 機能選択 settings) and a summary of 売上高 (the test's
-    ''' own): a voucher typed key by key (No. 78, 4/10, 131 to 511, 120,000): at the debit side's 入力 box, clicked, the tax guide heads
-    ''' its columns in words over the input kinds, rates, tax categories and invoice kinds; at the summary the 連想摘要 guide
-    ''' heads its columns in words and lists the summary under 売上高 as 51. The voucher is not confirmed.
+    ''' own): a voucher typed key by key (No. 78, 4/10, 131 to 511, 120,000): at the debit side's 入力 box, clicked, the tax
+    ''' guide lists the input kinds, rates, tax categories and invoice kinds under its labels (入力区分 … 請求書等有無区分); at
+    ''' the summary the 連想摘要 guide lists the summary as 51 under the credit account's label 売上高. Neither grid shows a
+    ''' header row of its own under the labels. The voucher is not confirmed.
     ''' </summary>
     <Fact>
     Public Sub GuidesHeadTheirColumnsAndListTheirRows()
-        Dim tax As String = Nothing, summary As String = Nothing, credit As String = Nothing
-        Dim firstRow = Function(screen As Form, name As String)
-                           Dim grid As Control = screen.Controls.Find(name, True).FirstOrDefault(Function(g) g.Visible)
-                           If grid Is Nothing Then Return name & " not shown"
-                           Dim view = BMenuJob.GridView(grid)
-                           If view.RowCount = 0 Then Return name & " empty"
-                           Return String.Join(",", view.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible AndAlso CStr(view(c.Index, 0).FormattedValue) <> "").
-                                                   Select(Function(c) c.HeaderText & "=" & CStr(view(c.Index, 0).FormattedValue)))
-                       End Function
+        Dim tax As String = Nothing, summary As String = Nothing
         Dim settings As Object()() = {({"M_ZaiBasicInfo", "TekiyoGuideDispKbn", 1}), ({"M_ZaiBasicInfo", "ShohizeiGuideDispKbn", 1})}
         Db.Exec("INSERT INTO M_ZaiTekiyoRenso (JimushoID, NaibuID, KamokuNaibuID, RensoTekiyoNumber, UseCount, Tekiyo, Furigana, LastUpdateUserID, LastUpdateTime, TokureiName) VALUES ('0001', 1, 5, 1, 0, @p0, '', 'zai01', '2026-04-01', '')", "商品売上")
         Dim job As New BMenuJob(Function(f) False)
@@ -141,10 +134,9 @@ Public Class J02SwJobTests
                                                                               Keyboard(screen, "78~4~10~131~")
                                                                               screen.Controls.Find("uclKariInputKbn", True).Single().Select() ' the user clicks the passed-over 入力 box
                                                                               Application.DoEvents()
-                                                                              tax = firstRow(screen, "shtShohizei")
+                                                                              tax = GuideFirstRow(screen, "shtShohizei")
                                                                               Keyboard(screen, "~511~120000~")
-                                                                              summary = firstRow(screen, "shtRensoTekiyo")
-                                                                              credit = String.Join("/", screen.Controls.Find("shtRensoTekiyo", True).Where(Function(g) g.Visible).Select(Function(g) g.Parent.Controls.Find("lblKashi", True).Single().Text))
+                                                                              summary = GuideFirstRow(screen, "shtRensoTekiyo")
                                                                               screen.Close()
                                                                               Application.DoEvents()
                                                                           End Sub)
@@ -155,10 +147,111 @@ Public Class J02SwJobTests
             Db.Exec("DELETE FROM T_FwkExclusion WHERE JimushoID = '0001' AND NaibuID = 1 AND DetailesFuncID = 'ZaiF'")
         End Try
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
-        Assert.Equal("コード=0,入力区分=税外,コード=0,税率区分=0.00%,コード=0,課税区分=対象外,コード=0,請求書等有無区分=請求対象外", tax)
-        Assert.Equal("売上高", credit)
-        Assert.Equal("No.=51,摘要=商品売上", summary)
+        Assert.Equal("入力区分=0,入力区分=税外,税率区分=0,税率区分=0.00%,課　　税　　区　　分=0,課　　税　　区　　分=対象外,請求書等有無区分=0,請求書等有無区分=請求対象外", tax)
+        Assert.Equal("売上高=51,売上高=商品売上", summary)
     End Sub
+
+    ''' <summary>
+    ''' 02-31 with the account guide shown (the client's 機能選択 setting): at the debit account box of a voucher typed key by
+    ''' key (No. 78, 4/10) the 勘定科目一覧 lists each group's first account, code and name, under its label (資産科目 111 現金,
+    ''' 負債・純資産科目 311 買掛金, 費用科目 611 仕入高), with no header row of its own.
+    ''' </summary>
+    <Fact>
+    Public Sub AccountGuideListsTheAccountsUnderTheirGroups()
+        Dim accounts As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            ClientSettings.Run({({"M_ZaiBasicInfo", "KanjoGuideDispKbn", 1})}, Sub()
+                                                                                   job.Run("mnuSwShiwakeInput", Sub(screen)
+                                                                                                                    Dim selector = screen.Controls.Find("GetsujiSelector1", True).Single()
+                                                                                                                    If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then
+                                                                                                                        ClickMonth(screen.Controls.Find("Button1", True).Single())
+                                                                                                                    End If
+                                                                                                                    Keyboard(screen, "78~4~10~")
+                                                                                                                    accounts = GuideFirstRow(screen, "shtKamoku")
+                                                                                                                    screen.Close()
+                                                                                                                    Application.DoEvents()
+                                                                                                                End Sub)
+                                                                               End Sub)
+        Finally
+            Db.Exec("DELETE FROM T_FwkExclusion WHERE JimushoID = '0001' AND NaibuID = 1 AND DetailesFuncID = 'ZaiF'")
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("資産科目=111,資産科目=現金,負債・純資産科目=311,負債・純資産科目=買掛金,費用科目=611,費用科目=仕入高", accounts)
+    End Sub
+
+    ''' <summary>
+    ''' 02-31 with the summary guide switched on and a summary of 売上高 (the test's own): a voucher typed key by key (No. 79,
+    ''' 4/10, 131 to 511, 120,000) stops at the 摘要 box with the 連想摘要 guide shown; its summary double-clicked with the mouse
+    ''' goes into the 摘要 box. The voucher is not confirmed.
+    ''' </summary>
+    <Fact>
+    Public Sub ADoubleClickedSummaryGoesIntoTheSummaryBox()
+        Dim typed As String = Nothing
+        Db.Exec("INSERT INTO M_ZaiTekiyoRenso (JimushoID, NaibuID, KamokuNaibuID, RensoTekiyoNumber, UseCount, Tekiyo, Furigana, LastUpdateUserID, LastUpdateTime, TokureiName) VALUES ('0001', 1, 5, 1, 0, @p0, '', 'zai01', '2026-04-01', '')", "商品売上")
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            ClientSettings.Run({({"M_ZaiBasicInfo", "TekiyoGuideDispKbn", 1})}, Sub()
+                                                                                    job.Run("mnuSwShiwakeInput", Sub(screen)
+                                                                                                                     Dim selector = screen.Controls.Find("GetsujiSelector1", True).Single()
+                                                                                                                     If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then
+                                                                                                                         ClickMonth(screen.Controls.Find("Button1", True).Single())
+                                                                                                                     End If
+                                                                                                                     Keyboard(screen, "79~4~10~131~511~120000~")
+                                                                                                                     Dim view As DataGridView = BMenuJob.GridView(screen.Controls.Find("shtRensoTekiyo", True).Single(Function(g) g.Visible))
+                                                                                                                     Dim cell As DataGridViewCell = view.Rows(0).Cells.Cast(Of DataGridViewCell)().Single(Function(c) CStr(c.FormattedValue) = "商品売上")
+                                                                                                                     Dim box As System.Drawing.Rectangle = view.GetCellDisplayRectangle(cell.ColumnIndex, 0, False)
+                                                                                                                     Dim at As New System.Drawing.Point(box.X + box.Width \ 2, box.Y + box.Height \ 2)
+                                                                                                                     Cursor.Position = view.PointToScreen(at)
+                                                                                                                     ' the left button pressed and released twice over the summary, the second press a double-click
+                                                                                                                     For Each msg As Integer In {&H201, &H202, &H203, &H202}
+                                                                                                                         GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view, New Object() {Message.Create(view.Handle, msg, New IntPtr(If(msg = &H202, 0, 1)), New IntPtr(at.Y << 16 Or at.X))})
+                                                                                                                         Application.DoEvents()
+                                                                                                                     Next
+                                                                                                                     typed = screen.Controls.Find("uclTekiyo", True).Single().Text
+                                                                                                                     screen.Close()
+                                                                                                                     Application.DoEvents()
+                                                                                                                 End Sub)
+                                                                                End Sub)
+        Finally
+            Db.Exec("DELETE FROM M_ZaiTekiyoRenso WHERE JimushoID = '0001' AND NaibuID = 1 AND Tekiyo = @p0", "商品売上")
+            Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND DenpyoNumber = 79")
+            Db.Exec("DELETE FROM T_FwkExclusion WHERE JimushoID = '0001' AND NaibuID = 1 AND DetailesFuncID = 'ZaiF'")
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("商品売上", typed)
+    End Sub
+
+    ''' <summary>
+    ''' The first row of a journal guide's list as the user reads it: each cell shown with a value, as the label right over
+    ''' its column (the guide's heading) = the value; a header row the grid shows of its own comes first, with its words.
+    ''' </summary>
+    Private Shared Function GuideFirstRow(screen As Form, name As String) As String
+        Dim grid As Control = screen.Controls.Find(name, True).FirstOrDefault(Function(g) g.Visible)
+        If grid Is Nothing Then Return name & " not shown"
+        Dim view As DataGridView = BMenuJob.GridView(grid)
+        If view.RowCount = 0 Then Return name & " empty"
+        Dim top As Integer = grid.PointToScreen(System.Drawing.Point.Empty).Y
+        Dim headings As New List(Of Tuple(Of System.Drawing.Rectangle, String))()
+        Dim walk As Action(Of Control) = Nothing
+        walk = Sub(parent As Control)
+                   For Each c As Control In parent.Controls
+                       If c Is grid OrElse Not c.Visible Then Continue For
+                       Dim shownAt As System.Drawing.Rectangle = c.RectangleToScreen(c.ClientRectangle)
+                       If c.GetType().Name.Contains("Label") AndAlso shownAt.Top < top AndAlso shownAt.Bottom >= top - 2 Then headings.Add(Tuple.Create(shownAt, c.Text))
+                       walk(c)
+                   Next
+               End Sub
+        walk(grid.Parent)
+        Dim shown = view.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible AndAlso CStr(view(c.Index, 0).FormattedValue) <> "").
+            Select(Function(c)
+                       Dim x As Integer = view.PointToScreen(New System.Drawing.Point(view.GetColumnDisplayRectangle(c.Index, False).X + c.Width \ 2, 0)).X
+                       Dim over = headings.FirstOrDefault(Function(l) l.Item1.Left <= x AndAlso x < l.Item1.Right)
+                       Return If(over Is Nothing, "", over.Item2) & "=" & CStr(view(c.Index, 0).FormattedValue)
+                   End Function)
+        Dim header As String = If(view.ColumnHeadersVisible, "header row " & String.Join(",", view.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText)) & ": ", "")
+        Return header & String.Join(",", shown)
+    End Function
 
     ''' <summary>
     ''' Keys from the keyboard to the control that has the focus, as the message loop hands them on: digits as typed
