@@ -6,7 +6,7 @@ Imports Jalnorex.Ixvorio.Zai.Gt.Data
 ''' <summary>
 ''' 報告式試算表の明細のサブレポート。ZaiGtHokokushikiShisanhyoOutputEditSubL / SubR が
 ''' 表区分ごとの明細行（C_ZaiShisanhyoHakushiMeisaiRow の配列）を DataSource に渡し、
-''' 表の見出し（TitleName）が変わるところで見出しを出す。列の見出しは親帳票のページヘッダにある。
+''' 表の見出し（TitleName）が変わるところで見出しとその下に列の見出しを出す（親帳票のページヘッダに列の見出しはない）。
 ''' </summary>
 <ClassVersion("1.0.0")>
 Public Class ZaiGtHokokushikiShisanhyoOutputEditSub

@@ -90,6 +90,9 @@ Public Class J02GtOutputJobTests
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
         Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
         Assert.Contains("110,000", result.Text)
+        ' Each table's column headings, under its title and above its first account.
+        Assert.Matches(New Regex("\] TextBox txtTitleName: 損 益 計 算 書\r?\n(?:.*\r?\n)*?.* x=\s*([\d.]+) [^\]]*\] Label lblKamokuCode: コード\r?\n(?:.*\r?\n)*?.* x=\s*\1 [^\]]*\] TextBox KamokuCode: 511\r?\n"), result.Text)
+        Assert.Contains("Label lblTogetsuZandaka: 当月残高", result.Text)
     End Sub
 
     ''' <summary>

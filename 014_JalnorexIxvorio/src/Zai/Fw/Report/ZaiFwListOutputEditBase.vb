@@ -121,7 +121,8 @@ Namespace Zai.Fw.Report
 
         ''' <summary>
         ''' 帳票データの列 dataField の値が変わるたびに、その値を見出しとして出すグループヘッダを加える
-        ''' （サブレポートとして明細だけを出す帳票の見出し）
+        ''' （サブレポートとして明細だけを出す帳票の見出し。サブレポートはページヘッダを出さないので、
+        ''' 列見出しはページヘッダからこのグループヘッダの見出しの下へ移す）
         ''' </summary>
         Protected Function AddGroupTitle(ByVal dataField As String) As GroupHeader
             Dim header As New GroupHeader()
@@ -137,6 +138,12 @@ Namespace Zai.Fw.Report
             txt.Height = RowHeight
             txt.Style = "text-align: center"
             header.Controls.Add(txt)
+            For Each ctrl As ARControl In Me.PageHeader.Controls.Where(Function(c) c IsNot Me.lblTitle).ToList()
+                Me.PageHeader.Controls.Remove(ctrl)
+                ctrl.Top += RowHeight - TitleHeight
+                header.Controls.Add(ctrl)
+            Next
+            header.Height = Me.PageHeader.Height - TitleHeight + RowHeight
             Me.Sections.Insert(Me.Sections.IndexOf(Me.Detail), header)
             Return header
         End Function
