@@ -1003,6 +1003,10 @@ Namespace GrapeCity.Win.ElTabelle
                 Return New Position(CurrentColumn, CurrentRow)
             End Get
             Set(value As Position)
+                ' a move the caller makes while the user is in the grid leaves the cell as the user's own move does
+                ' (LeaveCell, which may refuse it), where its handlers take in what was typed
+                If ContainsFocus AndAlso Not m_InLeaveCell AndAlso (value.Row <> CurrentRow OrElse value.Column <> CurrentColumn) _
+                    AndAlso Not OnGridLeaveCell(CurrentRow, CurrentColumn, value.Row, value.Column) Then Return
                 MoveTo(value.Row, value.Column)
             End Set
         End Property
@@ -1235,7 +1239,20 @@ Namespace GrapeCity.Win.ElTabelle
             RaiseEvent CellNotify(Me, New CellNotifyEventArgs(New Position(column, row), CellNotifyEvents.CheckedChanged))
         End Sub
 
+        ''' <summary>While LeaveCell and EnteringCell are raised (a handler's move then is no leaving of its own)</summary>
+        Private m_InLeaveCell As Boolean
+
         Protected Overrides Function OnGridLeaveCell(row As Integer, column As Integer, newRow As Integer, newColumn As Integer) As Boolean
+            If m_InLeaveCell Then Return True
+            m_InLeaveCell = True
+            Try
+                Return LeaveCellTo(row, column, newRow, newColumn)
+            Finally
+                m_InLeaveCell = False
+            End Try
+        End Function
+
+        Private Function LeaveCellTo(row As Integer, column As Integer, newRow As Integer, newColumn As Integer) As Boolean
             Dim e As New LeaveCellEventArgs(New Position(column, row), New Position(newColumn, newRow), MoveStatus.OnChanged)
             RaiseEvent LeaveCell(Me, e)
             If e.Cancel Then Return False

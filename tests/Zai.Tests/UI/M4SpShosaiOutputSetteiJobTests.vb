@@ -116,6 +116,61 @@ Public Class M4SpShosaiOutputSetteiJobTests
         Assert.Equal("仕入高 611 741", shown)
     End Sub
 
+    ''' <summary>
+    ''' 13-61, 決算書's 設定, tab 3.損益計算書: the blank second account cell of the line of 611 仕入高 clicked and 511 typed
+    ''' with Enter, as the keyboard does, stays (the line's codes in order, 511 611); 閉じる (F12) and its question answered Yes store it:
+    ''' 設定 again shows 511 611 on the line, named after its first account (the seed's lines print the account's name, NameKbn 0).
+    ''' </summary>
+    <Fact>
+    Public Sub AnAccountTypedIntoABlankCellShowsAgain()
+        Dim shown As String = Nothing, typed As String = Nothing, row As Integer = -1
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiSpChohyobetsuSettei" Then Return False
+                                    Dim first As Boolean = row < 0
+                                    f.Controls.Find("mstHyoKbnName", True).Single().Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.OfType(Of Button)()).Single(Function(b) b.Text = "3.損益計算書").PerformClick()
+                                    Application.DoEvents()
+                                    Dim sheet As JalnorexSheetEx = DirectCast(f.Controls.Find("shtChohyoInyoKamoku2", True).Single(), JalnorexSheetEx)
+                                    If first Then
+                                        row = Enumerable.Range(0, sheet.MaxRows).First(Function(r) sheet(4, r).Text = "611")
+                                        Dim view As DataGridView = BMenuJob.GridView(sheet)
+                                        Dim cell As System.Drawing.Rectangle = view.GetCellDisplayRectangle(5, row, False)
+                                        Dim at As New IntPtr((cell.Y + cell.Height \ 2) << 16 Or (cell.X + cell.Width \ 2))
+                                        For Each msg As Integer In {&H201, &H202}
+                                            GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view, New Object() {Message.Create(view.Handle, msg, New IntPtr(If(msg = &H201, 1, 0)), at)})
+                                        Next
+                                        Application.DoEvents()
+                                        J02SwJobTests.Keyboard(f, "511~")
+                                        typed = sheet(4, row).Text & " " & sheet(5, row).Text
+                                        BMenuJob.Press(f, 12)
+                                    Else
+                                        shown = sheet(1, row).Text & " " & sheet(4, row).Text & " " & sheet(5, row).Text
+                                        f.Close()
+                                    End If
+                                    Return True
+                                End Function)
+        Dim before As Object() = Nothing
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            before = Read(con)
+        End Using
+        Try
+            job.Run("mnuSpShosaiOutputSetteiInput", Sub(screen)
+                                                       Dim list As Control = screen.Controls.Find("shtChohyoBetuSetteiInfo", True).Single()
+                                                       BMenuJob.Click(list, 2, 0)
+                                                       BMenuJob.Click(list, 2, 0)
+                                                   End Sub)
+        Finally
+            Db.Exec("DELETE FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 1 AND HyoKbn = 3 AND GyoRenban = 611 AND InyoKamokuNaibuID = 5")
+            Using con As SqlConnection = Connection.Create("Pap05DB")
+                con.Open()
+                Restore(con, before)
+            End Using
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+        Assert.Equal("511 611", typed)
+        Assert.Equal("売上高 511 611", shown)
+    End Sub
+
     Private Shared Sub Restore(ByVal con As SqlConnection, ByVal before As Object())
         Using cmd As New SqlCommand("UPDATE M_ZaiOutputStyle SET ShosaiSeizogenkaHyodai = @p2, ShosaiFugoKbn = @p3 WHERE JimushoID = @p0 AND NaibuID = @p1", con)
             cmd.Parameters.AddWithValue("@p0", "0001")
