@@ -333,6 +333,10 @@ UPDATE M_ZaiOutputStyle SET KbHyoshiOutputKbn = 1, KbHyoshiName = N'経営分析
 -- the closing statements' cover design at the design screen's first choice (058 frmZaiFw2KessanYoshikiDesignSelect, design 0,
 -- which 004 ZaiKsKessanshoHyoshiOutputEditSub prints with no logo picture); NULL made it load the picture 'KsHyoshiP.JPG', in no part
 UPDATE M_ZaiOutputStyle SET KessanshoHyoshiDesignKbn = N'0' WHERE JimushoID = N'0001' AND NaibuID = 1;
+-- the sign of negative amounts as 13-61 詳細出力設定 shows it chosen for the empty value (△, '1', 019
+-- frmZaiSpShosaiOutputSetteiInput); NULL made 04-51's Excel (079 ZaiHjShukeiOutputEdit_exl) refuse with
+-- 負の場合の符号表現にエラーデータがあります。 and the report base (014 ZaiFwAREditBase) print a minus that screen doesn't show
+UPDATE M_ZaiOutputStyle SET ShosaiFugoKbn = N'1' WHERE JimushoID = N'0001' AND NaibuID = 1;
 
 -- the client's closing statement (M_ZaiKessansho), as client creation makes it with nothing entered; 006 frmZaiKsInput
 -- writes its output settings into this row at Load;

@@ -165,40 +165,30 @@ Public Class CHjSubAccountTests
     <Fact>
     Public Sub ShukeiWritesTheSubAccountsAmount()
         WithSubAccountVoucher(Sub(context)
-                                  ' Negatives with a minus sign, as chosen in the output style (the seeded client has none chosen, which the edit refuses).
-                                  Dim style = DirectCast(New ZaiOutputStyleDac().SelectInfo(context.JimushoID, context.Komonsaki.NaibuID), ZaiOutputStyleData)
-                                  Dim kept As Object = style.M_ZaiOutputStyle(0)("ShosaiFugoKbn")
-                                  style.M_ZaiOutputStyle(0)("ShosaiFugoKbn") = "0"
-                                  Call New ZaiOutputStyleDac().UpdateInfo(style)
-                                  Try
-                                      Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "ReportPrint")
-                                      IO.Directory.CreateDirectory(dir)
-                                      Dim before = IO.Directory.GetFiles(dir)
-                                      Dim job As New BMenuJob(Function(f) False)
-                                      job.Run("mnuHjShukeiOutput", Sub(frm)
-                                                                       DirectCast(frm.Controls.Find("optExcel", True)(0), RadioButton).Checked = True
-                                                                       DirectCast(frm.Controls.Find("uclOutputMonth", True)(0), Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor).Value = 3
-                                                                       frm.GetType().GetMethod("frmZaiHjShukeiOutput_F9KeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, Nothing)
-                                                                       Application.DoEvents()
-                                                                   End Sub)
-                                      Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
-                                      Dim book As String = IO.Directory.GetFiles(dir, "ZaiHjShukeiOutputEdit-*.xlsx").Except(before).SingleOrDefault()
-                                      Assert.True(book IsNot Nothing, "no workbook was written")
-                                      Using xls As New ExcelCreator.XlsCreator()
-                                          xls.ReadBook(book)
-                                          xls.SheetNo = Enumerable.Range(0, xls.SheetCount).First(Function(i)
-                                                                                                     xls.SheetNo = i
-                                                                                                     Return xls.SheetName = "補助集計表"
-                                                                                                 End Function)
-                                          Dim line As Integer = Enumerable.Range(1, 60).First(Function(r) Convert.ToString(xls.Cell("C" & r).Value) = "補助得意先")
-                                          ' Column H is the period's debit movement; Q, AC and AI carry the same amount on to the balance.
-                                          Assert.Equal("54,321", Convert.ToString(xls.Cell("H" & line).Value).Trim())
-                                      End Using
-                                  Finally
-                                      style = DirectCast(New ZaiOutputStyleDac().SelectInfo(context.JimushoID, context.Komonsaki.NaibuID), ZaiOutputStyleData)
-                                      style.M_ZaiOutputStyle(0)("ShosaiFugoKbn") = kept
-                                      Call New ZaiOutputStyleDac().UpdateInfo(style)
-                                  End Try
+                                  ' Negatives with △, as the seeded output style has them (13-61's choice; the edit refused the empty value the seed had).
+                                  Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "ReportPrint")
+                                  IO.Directory.CreateDirectory(dir)
+                                  Dim before = IO.Directory.GetFiles(dir)
+                                  Dim job As New BMenuJob(Function(f) False)
+                                  job.Run("mnuHjShukeiOutput", Sub(frm)
+                                                                   DirectCast(frm.Controls.Find("optExcel", True)(0), RadioButton).Checked = True
+                                                                   DirectCast(frm.Controls.Find("uclOutputMonth", True)(0), Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor).Value = 3
+                                                                   frm.GetType().GetMethod("frmZaiHjShukeiOutput_F9KeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, Nothing)
+                                                                   Application.DoEvents()
+                                                               End Sub)
+                                  Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+                                  Dim book As String = IO.Directory.GetFiles(dir, "ZaiHjShukeiOutputEdit-*.xlsx").Except(before).SingleOrDefault()
+                                  Assert.True(book IsNot Nothing, "no workbook was written")
+                                  Using xls As New ExcelCreator.XlsCreator()
+                                      xls.ReadBook(book)
+                                      xls.SheetNo = Enumerable.Range(0, xls.SheetCount).First(Function(i)
+                                                                                                 xls.SheetNo = i
+                                                                                                 Return xls.SheetName = "補助集計表"
+                                                                                             End Function)
+                                      Dim line As Integer = Enumerable.Range(1, 60).First(Function(r) Convert.ToString(xls.Cell("C" & r).Value) = "補助得意先")
+                                      ' Column H is the period's debit movement; Q, AC and AI carry the same amount on to the balance.
+                                      Assert.Equal("54,321", Convert.ToString(xls.Cell("H" & line).Value).Trim())
+                                  End Using
                               End Sub)
     End Sub
 

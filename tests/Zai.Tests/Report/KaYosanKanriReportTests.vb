@@ -63,8 +63,8 @@ Public Class KaYosanKanriReportTests
         Assert.Matches(New Regex("=== Page 1 / 1 ", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" TogetsuHassei: 1,500,000\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" TogetsuShokaritsu: 75\.00\r?$", RegexOptions.Multiline), text)
-        ' The seeded client has no output style row, so a negative budget prints with a minus sign.
-        Assert.Matches(New Regex(" NenkanYosan: -24,000\r?$", RegexOptions.Multiline), text)
+        ' The seeded client's output style chooses △ for negatives (13-61), so a negative budget prints with it.
+        Assert.Matches(New Regex(" NenkanYosan: △24,000\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" TogetsuEigyoNinzu: 3\r?$", RegexOptions.Multiline), text)
     End Sub
 
