@@ -1,4 +1,4 @@
-Imports System.ComponentModel
+﻿Imports System.ComponentModel
 Imports GrapeCity.Win.Input
 
 Namespace Jalnorex.Ixvorio.Framework.UI
@@ -394,6 +394,12 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             If Not Char.IsControl(e.KeyChar) AndAlso Not Char.IsDigit(e.KeyChar) AndAlso e.KeyChar <> "."c AndAlso e.KeyChar <> "-"c Then
                 e.Handled = True
                 Return
+            End If
+            ' 整数部は入力の書式(Format)の桁(# と 0)の数まで入ります(書式 "##" の日に 3 桁目は入りません)
+            If Char.IsDigit(e.KeyChar) AndAlso Format IsNot Nothing AndAlso Format.Pattern.Split("."c)(0).Count(Function(c) c = "#"c OrElse c = "0"c) > 0 Then
+                Dim t As String = Me.Text.Remove(Me.SelectionStart, Me.SelectionLength).Insert(Me.SelectionStart, e.KeyChar)
+                e.Handled = t.Split("."c)(0).Count(Function(c) Char.IsDigit(c)) > Format.Pattern.Split("."c)(0).Count(Function(c) c = "#"c OrElse c = "0"c)
+                If e.Handled Then Return
             End If
             MyBase.OnKeyPress(e)
         End Sub

@@ -45,7 +45,8 @@ Public Class KcCheckJobTests
 
     ''' <summary>
     ''' 10-41 仕訳エラーチェック: a pattern as its setting screen stores it (amounts 100,000 to 999,999,999, the rest left as
-    ''' the screen clears it), its 実行 clicked in the pattern grid (the cell then shows a tick), 当期 4/1 to 4/30 typed and F10 開始: the error list shows the
+    ''' the screen clears it), its 実行 clicked in the pattern grid (the cell then shows a tick), 当期 4/1 to 4/30 typed (the end day 30 typed again after a click
+    ''' before its digits, which its two-digit box refuses) and F10 開始: the error list shows the
     ''' April sale of 110,000 under the pattern (voucher number and amount, with its separator), not the 50,000 one, and counts one voucher; its
     ''' F9 output dialog shows its guide text.
     ''' </summary>
@@ -77,8 +78,12 @@ Public Class KcCheckJobTests
                                                        BMenuJob.Click(sheet, 0, 0)
                                                        ticked = ShowsTick(BMenuJob.GridView(sheet), 0, 0)
                                                        For Each box In {"txtFromCheckKikanMonth:4", "txtFromCheckKikanDay:1", "txtToCheckKikanMonth:4", "txtToCheckKikanDay:30"}
-                                                           CObj(screen.Controls.Find(box.Split(":"c)(0), True).Single()).Value = CInt(box.Split(":"c)(1))
+                                                           BMenuJob.Type(screen.Controls.Find(box.Split(":"c)(0), True).Single(), box.Split(":"c)(1))
                                                        Next
+                                                       Dim toDay As Control = screen.Controls.Find("txtToCheckKikanDay", True).Single()
+                                                       GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(toDay, {New MouseEventArgs(MouseButtons.Left, 1, 2, toDay.Height \ 2, 0)})
+                                                       GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(toDay, {New MouseEventArgs(MouseButtons.Left, 1, 2, toDay.Height \ 2, 0)})
+                                                       BMenuJob.Type(toDay, "30")
                                                        BMenuJob.Press(screen, 10)
                                                        Dim list As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "frmZaiKcErrorList" AndAlso Not f.IsDisposed)
                                                        If list Is Nothing Then Return
