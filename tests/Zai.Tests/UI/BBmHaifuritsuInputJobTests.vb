@@ -5,7 +5,7 @@ Imports Jalnorex.Ixvorio.Framework.UI
 ''' management on: the common-cost department's code typed lists the accounts with a column per allocation target; on
 ''' 支払手数料's row the basis typed as 1 (配賦率指定) and 100 (%) typed for the target (each cell clicked, its keys typed)
 ''' are saved by 確認, which closes the screen (M_ZaiHaifuKijun, M_ZaiBumonHaifuritsu 1.0000); pressed open again, the row
-''' shows them and 確認 closes it. The departments, their link (as 05-32 writes it) and the rows saved are the test's own
+''' shows them (the rate as 100.0, in its cell's format) and 確認 closes it. The departments, their link (as 05-32 writes it) and the rows saved are the test's own
 ''' and removed at the end.
 ''' </summary>
 <Collection("Database")>
@@ -52,7 +52,7 @@ Public Class BBmHaifuritsuInputJobTests
                                                         J02SwJobTests.Keyboard(screen, "K35~")
                                                         Dim sheet = DirectCast(screen.Controls.Find("shtBumonHaifuritsu", True).Single(), JalnorexSheetEx)
                                                         Dim row As Integer = Enumerable.Range(0, sheet.MaxRows).First(Function(r) sheet(0, r).Text = "741")
-                                                        reopened = sheet(2, row).Text & " " & CDec(sheet(3, row).Text).ToString("0.#")
+                                                        reopened = sheet(2, row).Text & " " & sheet(3, row).Text
                                                         DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
                                                         Application.DoEvents()
                                                         closed = closed AndAlso (screen.IsDisposed OrElse Not screen.Visible)
@@ -69,7 +69,7 @@ Public Class BBmHaifuritsuInputJobTests
         Assert.Empty(job.Errors)
         Assert.Equal("支払手数料 T35", listed)
         Assert.Equal("1：配賦率指定 100.0 ", shown)
-        Assert.Equal("1：配賦率指定 100", reopened)
+        Assert.Equal("1：配賦率指定 100.0", reopened)
         Assert.DoesNotContain(job.Messages, Function(m) m.Contains("100%"))
         Assert.True(closed)
         Assert.Equal("1", CStr(basis))
