@@ -98,10 +98,11 @@ Partial Public Class frmZaiSwSuitochoInput
     End Function
 
     ''' <summary>
-    ''' 固定コピーする項目か: 入力設定が「1」で前の伝票があり、Enter で前へ進んで入った、追加か挿入の入力中の項目。
+    ''' 固定コピーする項目か: 入力設定が「1」で前の伝票があり(0 行目は繰越残高の行: 最初の伝票は 1 行目)、Enter で前へ進んで
+    ''' 入った、追加か挿入の入力中の項目。
     ''' </summary>
     Private Function IsKoteiCopy(ByVal sender As Object) As Boolean
-        Return GetInputSettei(sender).Equals("1") AndAlso PreShiwakeDenpyo IsNot Nothing AndAlso isForwardTabMoveByEnter AndAlso
+        Return GetInputSettei(sender).Equals("1") AndAlso 1 < CurrentDenpyoIndex AndAlso PreShiwakeDenpyo IsNot Nothing AndAlso isForwardTabMoveByEnter AndAlso
             (CurrentInputAreaMode = InputAreaMode.Add OrElse CurrentInputAreaMode = InputAreaMode.Insert)
     End Function
 

@@ -55,6 +55,48 @@ Public Class M2SwJournalScreensTests
     End Sub
 
     ''' <summary>
+    ''' 入力項目設定 of the cash book set back by its 初期値へ戻す (month copied, internal transaction and tax fields passed
+    ''' over) and confirmed: the first line has no voucher before it to copy its month from, so Enter stops at the month
+    ''' the screen shows (May) and the line typed on with Enter is saved and shown again (the settings are put back).
+    ''' </summary>
+    <Fact>
+    Public Sub TheCashBooksFirstLineKeepsItsMonthWithTheInitialInputSettings()
+        Dim balance As Object = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Dim initial As Object()() = {"Month", "NaibuTorihiki", "AiteInputKbn", "AiteZeiritsuKbn", "AiteKazeiKbn", "AiteSeikyuKbn", "Fusen", "KakuninMark"}.
+            Select(Function(c) New Object() {"M_ZaiInputSettei", "Suitocho" & c & "InputSettei", "0"}).ToArray()
+        Try
+            ClientSettings.Run(JournalStyle.Concat(initial).ToArray(), Sub() job.Run("mnuSwShiwakeInput", Sub(journal)
+                Dim book As Form = PressMenu(journal, "mnuSwSuitochoInputItem")
+                Dim settei As Form = PressMenu(book, "mnuInputItemSelectItem")
+                Field(Of Button)(settei, "btnClear").PerformClick()
+                Application.DoEvents()
+                Field(Of Button)(settei, "btnBaseAffirmation").PerformClick()
+                Application.DoEvents()
+                ChooseCashBook(book)
+                Field(Of Control)(book, "txtDenpyoNumber").Focus()
+                Application.DoEvents()
+                J02SwJobTests.Keyboard(book, "88~~12~~511~~~8888~")
+                Field(Of Control)(book, "uclTekiyo").Focus()
+                Application.DoEvents()
+                Field(Of Button)(book, "btnBaseAffirmation").PerformClick()
+                Application.DoEvents()
+                book.Close()
+                Application.DoEvents()
+                Dim again As Form = job.Open("mnuSwShiwakeInput")
+                ChooseCashBook(again)
+                balance = Field(Of DataView)(again, "ShiwakeDataView").Cast(Of DataRowView)().
+                    Where(Function(r) Object.Equals(r("NyukinKingaku"), 8888D)).Select(Function(r) r("GenzaiZandaka")).FirstOrDefault()
+            End Sub))
+            Assert.True(job.Errors.Count = 0 AndAlso job.Messages.Count = 1, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+            Assert.Equal({New Date(2026, 5, 12), 1, 5}, Voucher("SELECT DenpyoDate, KariKamokuNaibuID, KashiKamokuNaibuID FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND Kingaku = 8888"))
+            Assert.Equal(9777D, CDec(balance))
+        Finally
+            Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND Kingaku = 8888")
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' 表示 > 元帳: the months 5 to 5 and account 111 confirmed open the ledger with the voucher it holds (4,321 on the
     ''' credit side); its copy to the stacker (behind the VerR07 option, pressed behind it) runs the ledger's own handler;
     ''' the voucher corrected in the input area (No. 8, 23 May, 売上高, 2,468) is written when the ledger closes and the
