@@ -539,7 +539,7 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
         ' CType throws InvalidCastException when target is not a ZaiFwSwSeikyuKbnTextEditor.
         Dim seikyukbnControl As ZaiFwSwSeikyuKbnTextEditor = CType(target, ZaiFwSwSeikyuKbnTextEditor)
 
-        Dim seikyukbnData As ZaiFwSeikyuKbnData = GetSeikyuKbnData(seikyukbnControl.DBValue)
+        Dim seikyukbnData As ZaiFwSeikyuKbnData = GetSeikyuKbnData(seikyukbnControl.DBValue.ToString())
 
         '200804 摘要補足使用無し設定でも制御色を無視する
         Dim isColorSig As Boolean = Not ShiwakeInputBaseDataHolder.ShiwakeColor = "0"

@@ -97,6 +97,42 @@ Public Class M2SwJournalScreensTests
     End Sub
 
     ''' <summary>
+    ''' 入力形式選択 > 複合仕訳入力 with its 入力項目設定 set back by 初期値へ戻す and confirmed: May chosen, a voucher (No. 90,
+    ''' 14 May, 現金 / 売上高 4,444) typed with Enter, its line confirmed (行確定) and the voucher (確認) is written when the
+    ''' screen closes (the settings are put back).
+    ''' </summary>
+    <Fact>
+    Public Sub TheCompoundVoucherSavesAVoucherWithTheInitialInputSettings()
+        Dim job As New BMenuJob(Function(f) False)
+        Dim initial As Object()() = {"Month", "NaibuTorihiki", "InputKbn", "ZeiritsuKbn", "KazeiKbn", "SeikyuKbn", "Fusen", "KakuninMark"}.
+            Select(Function(c) New Object() {"M_ZaiInputSettei", "Fukugo" & c & "InputSettei", "0"}).ToArray()
+        Try
+            ClientSettings.Run(JournalStyle.Concat(initial).ToArray(), Sub() job.Run("mnuSwShiwakeInput", Sub(journal)
+                Dim fukugo As Form = PressMenu(journal, "mnuSwFukugoInputItem")
+                Dim settei As Form = PressMenu(fukugo, "mnuInputItemSelectItem")
+                Field(Of Button)(settei, "btnClear").PerformClick()
+                Application.DoEvents()
+                Field(Of Button)(settei, "btnBaseAffirmation").PerformClick()
+                Application.DoEvents()
+                ClickMay(fukugo)
+                Field(Of Control)(fukugo, "txtDenpyoNumber").Focus()
+                Application.DoEvents()
+                J02SwJobTests.Keyboard(fukugo, "90~~14~111~511~4444~~")
+                Field(Of Button)(fukugo, "btnRowAffirmation").PerformClick()
+                Application.DoEvents()
+                Field(Of Button)(fukugo, "btnBaseAffirmation").PerformClick()
+                Application.DoEvents()
+                fukugo.Close()
+                Application.DoEvents()
+            End Sub))
+            Assert.True(job.Errors.Count = 0 AndAlso job.Messages.Count = 1, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+            Assert.Equal({New Date(2026, 5, 14), 1, 5}, Voucher("SELECT DenpyoDate, KariKamokuNaibuID, KashiKamokuNaibuID FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND Kingaku = 4444"))
+        Finally
+            Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND Kingaku = 4444")
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' 表示 > 元帳: the months 5 to 5 and account 111 confirmed open the ledger with the voucher it holds (4,321 on the
     ''' credit side); its copy to the stacker (behind the VerR07 option, pressed behind it) runs the ledger's own handler;
     ''' the voucher corrected in the input area (No. 8, 23 May, 売上高, 2,468) is written when the ledger closes and the
