@@ -126,8 +126,8 @@ Public Class ZaiFwImplantGuideBumon
             Return
         End If
 
-        ' e.Column / 2 * 2は、空列などを含む0列目、2列目、4列目等のセルの位置を求める場合に使います。
-        Dim clickColNo As Integer = e.Position.Column \ 2 * 2
+        ' (e.Column / 2) * 2は、空列などを含む0列目、2列目、4列目等のセルの位置を求める場合に使います。
+        Dim clickColNo As Integer = (e.Position.Column \ 2) * 2
         ' Integer division sends a click on a name cell to the code cell of the same pair. For
         ' example, column 5 reads column 4, which holds Code3.
         Dim clickValue As Object = Me.shtBumon(e.Position.MRow, clickColNo, e.Position.Row).Value

@@ -215,12 +215,12 @@ Inherits ZaiFwImplantGuideBase
     ''' </summary>
     Private Sub shtTorihikisakiIchiran_CellDoubleClick(ByVal sender As Object, ByVal e As GrapeCity.Win.ElTabelle.MClickEventArgs) Handles shtTorihikisakiIchiran.CellDoubleClick
         ' Does nothing once Leave has cleared TargetControl. The clicked column is snapped to the
-        ' first column of its 7-column block, for example 5 \ 7 * 7 = 0, so the number cell is
+        ' first column of its 7-column block, for example (5 \ 7) * 7 = 0, so the number cell is
         ' read whichever cell was clicked. Blank and unnumbered rows hold no numeric value and are
         ' ignored.
         If TargetControl Is Nothing Then Return
         'セル座標
-        Dim retCol As Integer = e.Position.Column \ ColCount * ColCount
+        Dim retCol As Integer = (e.Position.Column \ ColCount) * ColCount
         'セル値
         Dim retValue As Object = shtTorihikisakiIchiran(e.Position.MRow, retCol, e.Position.Row).Value
         '数値の場合はコード入力として処理

@@ -73,13 +73,19 @@ Public Class ZaiFwSwTekiyoTextEditor
 
     Private Sub ZaiFwSwTekiyoTextEditor_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Leave
         ' Moving focus into one of these three guide lists keeps them bound to this box; leaving
-        ' for anything else unbinds them. Mono raises Leave before the focus has moved (a click
-        ' into a guide's list then read as leaving for elsewhere), so this is asked once it has.
+        ' for anything else unbinds them.
+        If Not m_ParentForm.RensoTekiyoGuide.ContainsFocus And Not m_ParentForm.KeyTekiyoGuide.ContainsFocus And Not m_ParentForm.CodeTekiyoGuide.ContainsFocus Then
+            m_ParentForm.RensoTekiyoGuide.TargetControl = Nothing
+            m_ParentForm.KeyTekiyoGuide.TargetControl = Nothing
+            m_ParentForm.CodeTekiyoGuide.TargetControl = Nothing
+        End If
+        ' Mono raises Leave before the focus has moved, so a click into a guide's list unbound
+        ' them above: once the focus has moved, a guide holding it with no target binds them back.
         Me.BeginInvoke(New MethodInvoker(Sub()
-                                             If Not m_ParentForm.RensoTekiyoGuide.ContainsFocus And Not m_ParentForm.KeyTekiyoGuide.ContainsFocus And Not m_ParentForm.CodeTekiyoGuide.ContainsFocus Then
-                                                 m_ParentForm.RensoTekiyoGuide.TargetControl = Nothing
-                                                 m_ParentForm.KeyTekiyoGuide.TargetControl = Nothing
-                                                 m_ParentForm.CodeTekiyoGuide.TargetControl = Nothing
+                                             If (m_ParentForm.RensoTekiyoGuide.ContainsFocus And m_ParentForm.RensoTekiyoGuide.TargetControl Is Nothing) Or (m_ParentForm.KeyTekiyoGuide.ContainsFocus And m_ParentForm.KeyTekiyoGuide.TargetControl Is Nothing) Or (m_ParentForm.CodeTekiyoGuide.ContainsFocus And m_ParentForm.CodeTekiyoGuide.TargetControl Is Nothing) Then
+                                                 m_ParentForm.RensoTekiyoGuide.TargetControl = Me
+                                                 m_ParentForm.KeyTekiyoGuide.TargetControl = Me
+                                                 m_ParentForm.CodeTekiyoGuide.TargetControl = Me
                                              End If
                                          End Sub))
     End Sub

@@ -198,16 +198,7 @@ Public Class J02SwJobTests
                                                                                                                          ClickMonth(screen.Controls.Find("Button1", True).Single())
                                                                                                                      End If
                                                                                                                      Keyboard(screen, "79~4~10~131~511~120000~")
-                                                                                                                     Dim view As DataGridView = BMenuJob.GridView(screen.Controls.Find("shtRensoTekiyo", True).Single(Function(g) g.Visible))
-                                                                                                                     Dim cell As DataGridViewCell = view.Rows(0).Cells.Cast(Of DataGridViewCell)().Single(Function(c) CStr(c.FormattedValue) = "商品売上")
-                                                                                                                     Dim box As System.Drawing.Rectangle = view.GetCellDisplayRectangle(cell.ColumnIndex, 0, False)
-                                                                                                                     Dim at As New System.Drawing.Point(box.X + box.Width \ 2, box.Y + box.Height \ 2)
-                                                                                                                     Cursor.Position = view.PointToScreen(at)
-                                                                                                                     ' the left button pressed and released twice over the summary, the second press a double-click
-                                                                                                                     For Each msg As Integer In {&H201, &H202, &H203, &H202}
-                                                                                                                         GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view, New Object() {Message.Create(view.Handle, msg, New IntPtr(If(msg = &H202, 0, 1)), New IntPtr(at.Y << 16 Or at.X))})
-                                                                                                                         Application.DoEvents()
-                                                                                                                     Next
+                                                                                                                     DoubleClickFirstRow(screen, "shtRensoTekiyo", "商品売上")
                                                                                                                      typed = screen.Controls.Find("uclTekiyo", True).Single().Text
                                                                                                                      screen.Close()
                                                                                                                      Application.DoEvents()
@@ -220,6 +211,53 @@ Public Class J02SwJobTests
         End Try
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
         Assert.Equal("商品売上", typed)
+    End Sub
+
+    ''' <summary>
+    ''' 02-31 with the account guide shown: a voucher typed key by key (No. 80, 4/10) stops at the debit account box with the
+    ''' 勘定科目一覧 shown; its account 現金 double-clicked with the mouse puts its code 111 into the account box. The voucher is
+    ''' not confirmed.
+    ''' </summary>
+    <Fact>
+    Public Sub ADoubleClickedAccountGoesIntoTheAccountBox()
+        Dim typed As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            ClientSettings.Run({({"M_ZaiBasicInfo", "KanjoGuideDispKbn", 1})}, Sub()
+                                                                                   job.Run("mnuSwShiwakeInput", Sub(screen)
+                                                                                                                    Dim selector = screen.Controls.Find("GetsujiSelector1", True).Single()
+                                                                                                                    If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then
+                                                                                                                        ClickMonth(screen.Controls.Find("Button1", True).Single())
+                                                                                                                    End If
+                                                                                                                    Keyboard(screen, "80~4~10~")
+                                                                                                                    DoubleClickFirstRow(screen, "shtKamoku", "現金")
+                                                                                                                    typed = screen.Controls.Find("uclKariKamokuCode", True).Single().Text
+                                                                                                                    screen.Close()
+                                                                                                                    Application.DoEvents()
+                                                                                                                End Sub)
+                                                                               End Sub)
+        Finally
+            Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND DenpyoNumber = 80")
+            Db.Exec("DELETE FROM T_FwkExclusion WHERE JimushoID = '0001' AND NaibuID = 1 AND DetailesFuncID = 'ZaiF'")
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("111", typed)
+    End Sub
+
+    ''' <summary>
+    ''' The cell of a journal guide's first row that shows the given text, double-clicked with the mouse: the left button
+    ''' pressed and released twice over it through the list's mouse messages, the second press a double-click.
+    ''' </summary>
+    Private Shared Sub DoubleClickFirstRow(screen As Form, name As String, text As String)
+        Dim view As DataGridView = BMenuJob.GridView(screen.Controls.Find(name, True).Single(Function(g) g.Visible))
+        Dim cell As DataGridViewCell = view.Rows(0).Cells.Cast(Of DataGridViewCell)().Single(Function(c) CStr(c.FormattedValue) = text)
+        Dim box As System.Drawing.Rectangle = view.GetCellDisplayRectangle(cell.ColumnIndex, 0, False)
+        Dim at As New System.Drawing.Point(box.X + box.Width \ 2, box.Y + box.Height \ 2)
+        Cursor.Position = view.PointToScreen(at)
+        For Each msg As Integer In {&H201, &H202, &H203, &H202}
+            GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view, New Object() {Message.Create(view.Handle, msg, New IntPtr(If(msg = &H202, 0, 1)), New IntPtr(at.Y << 16 Or at.X))})
+            Application.DoEvents()
+        Next
     End Sub
 
     ''' <summary>
