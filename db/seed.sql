@@ -333,6 +333,9 @@ UPDATE M_ZaiOutputStyle SET KbHyoshiOutputKbn = 1, KbHyoshiName = N'経営分析
 -- the closing statements' cover design at the design screen's first choice (058 frmZaiFw2KessanYoshikiDesignSelect, design 0,
 -- which 004 ZaiKsKessanshoHyoshiOutputEditSub prints with no logo picture); NULL made it load the picture 'KsHyoshiP.JPG', in no part
 UPDATE M_ZaiOutputStyle SET KessanshoHyoshiDesignKbn = N'0' WHERE JimushoID = N'0001' AND NaibuID = 1;
+-- the comparison statements' years at the style screen's first choice ('0' 当期と前期, 058 frmZaiFw2KessanYoshikiSettei);
+-- NULL made 032 ZaiKsCreateChukanHikakuBusinessLogic pair other periods, so 09-32 printed 自 明治-1866年 and no statement page
+UPDATE M_ZaiOutputStyle SET HikakuKessanTaishoNendo = N'0' WHERE JimushoID = N'0001' AND NaibuID = 1;
 
 -- the client's closing statement (M_ZaiKessansho), as client creation makes it with nothing entered; 006 frmZaiKsInput
 -- writes its output settings into this row at Load;

@@ -9,11 +9,11 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' conditions dialog (frmZaiKsInputShiji) answered with March and OK, F9 on the statement screen opens the comparison
 ''' output (frmZaiKsHikakuOutput); there PDF, no cover, F9 prints through 004 ZaiKsKessanshoOutputEdit the comparison
 ''' balance sheet with the client's name and 売掛金 (an account the other tests leave alone) at its May voucher of
-''' 80,000 in the current column. The test writes what the seed leaves to the client's creation or to the user: the
-''' client's closing statement and its 23 equity lines with nothing entered (M_ZaiKessansho, M_ZaiKessanshoKabunushi, as
-''' 031 ZaiFw2CreateKomonsakiLogic makes them; the screen's Load reads them), the style's comparison year "0" (the
-''' current year, F6) and the voucher; it puts all of it back at the end, and the statement rows the screen saves. 売掛金
-''' prints on its seeded line of report 9.
+''' 80,000 in the current column, the comparison years as the seeded style gives them (当期と前期). The test writes what
+''' the seed leaves to the client's creation or to the user: the client's closing statement and its 23 equity lines with
+''' nothing entered (M_ZaiKessansho, M_ZaiKessanshoKabunushi, as 031 ZaiFw2CreateKomonsakiLogic makes them; the screen's
+''' Load reads them) where the seed holds none, and the voucher; it puts all of it back at the end, and the statement rows
+''' the screen saves. 売掛金 prints on its seeded line of report 9.
 ''' </summary>
 <Collection("Database")>
 Public Class KKsHikakuKessanshoJobTests
@@ -49,7 +49,6 @@ Public Class KKsHikakuKessanshoJobTests
             For Each table As String In tables
                 If CInt(Scalar(con, "SELECT COUNT(*) FROM " & table & " WHERE JimushoID = '0001' AND NaibuID = 1")) = 0 Then empty.Add(table)
             Next
-            Dim nendo As Object = Scalar(con, "SELECT HikakuKessanTaishoNendo FROM M_ZaiOutputStyle WHERE JimushoID = '0001' AND NaibuID = 1")
             Try
                 If empty.Contains("M_ZaiKessansho") Then Exec(con, "INSERT INTO M_ZaiKessansho (JimushoID, NaibuID) VALUES ('0001', 1)")
                 If empty.Contains("M_ZaiKessanshoKabunushi") Then
@@ -57,13 +56,11 @@ Public Class KKsHikakuKessanshoJobTests
                         Exec(con, "INSERT INTO M_ZaiKessanshoKabunushi (JimushoID, NaibuID, Renban) VALUES ('0001', 1, @p0)", r)
                     Next
                 End If
-                Exec(con, "UPDATE M_ZaiOutputStyle SET HikakuKessanTaishoNendo = '0' WHERE JimushoID = '0001' AND NaibuID = 1")
                 Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 3, 80000, 5, 80000, 80000)",
                      Serial, New Date(2026, 5, 20))
                 job.Run("mnuKsHikakuKessanshoInput", Sub(screen) BMenuJob.Press(screen, 9))
             Finally
                 Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", Serial)
-                Exec(con, "UPDATE M_ZaiOutputStyle SET HikakuKessanTaishoNendo = @p0 WHERE JimushoID = '0001' AND NaibuID = 1", nendo)
                 For Each table As String In empty
                     Exec(con, "DELETE FROM " & table & " WHERE JimushoID = '0001' AND NaibuID = 1")
                 Next
