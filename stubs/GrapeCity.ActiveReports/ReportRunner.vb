@@ -86,6 +86,10 @@ Namespace GrapeCity.ActiveReports
             End If
             m_Margins = ps.Margins
             m_Report.PageNumber = 0
+            ' The first groups start on page 1, whose page header is laid out before they open.
+            For k As Integer = 0 To m_GroupStartPage.Length - 1
+                m_GroupStartPage(k) = 1
+            Next
             RunCore()
         End Sub
 

@@ -125,6 +125,8 @@ Public Class J02GtOutputJobTests
         Assert.Contains("TextBox KashiInputKbn: 税抜", result.Text)
         Assert.Contains("TextBox KashiKazeiKbn: 10", result.Text)
         Assert.Contains("TextBox KashiZeiritsuKbn: 10.00%", result.Text)
+        ' Its one page numbered 1 in the header (the page count runs by month).
+        Assert.Matches(New Regex(" TextBox Page: 1\r?$", RegexOptions.Multiline), result.Text)
     End Sub
 
     ''' <summary>02-55: the April voucher's sides on 売上高 and on the assets total 資産 (lines whose sides follow the output style).</summary>
