@@ -337,6 +337,9 @@ UPDATE M_ZaiOutputStyle SET KessanshoHyoshiDesignKbn = N'0' WHERE JimushoID = N'
 -- frmZaiSpShosaiOutputSetteiInput); NULL made 04-51's Excel (079 ZaiHjShukeiOutputEdit_exl) refuse with
 -- 負の場合の符号表現にエラーデータがあります。 and the report base (014 ZaiFwAREditBase) print a minus that screen doesn't show
 UPDATE M_ZaiOutputStyle SET ShosaiFugoKbn = N'1' WHERE JimushoID = N'0001' AND NaibuID = 1;
+-- the comparison statements' years at the style screen's first choice ('0' 当期と前期, 058 frmZaiFw2KessanYoshikiSettei);
+-- NULL made 032 ZaiKsCreateChukanHikakuBusinessLogic pair other periods, so 09-32 printed 自 明治-1866年 and no statement page
+UPDATE M_ZaiOutputStyle SET HikakuKessanTaishoNendo = N'0' WHERE JimushoID = N'0001' AND NaibuID = 1;
 
 -- the client's closing statement (M_ZaiKessansho), as client creation makes it with nothing entered; 006 frmZaiKsInput
 -- writes its output settings into this row at Load;
