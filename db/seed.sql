@@ -1557,6 +1557,21 @@ SELECT K.JimushoID, K.NaibuID, C.ChohyoNumber, CASE WHEN K.KamokuCode < 300 THEN
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT K.JimushoID, K.NaibuID, C.ChohyoNumber, CASE WHEN K.KamokuCode < 300 THEN 1 WHEN K.KamokuCode < 500 THEN 2 WHEN K.KamokuCode < 700 THEN 4 ELSE 5 END, K.KamokuCode, N'1', N'0', K.KamokuNaibuID, K.KamokuCode, K.KamokuCodeChar, 1, N'zai01', N'2026-04-01'
   FROM M_ZaiKanjoKamoku AS K CROSS JOIN (SELECT 7 AS ChohyoNumber UNION ALL SELECT 9) AS C WHERE K.JimushoID = N'0001' AND K.NaibuID = 1 AND K.KamokuCode <> 999;
+-- their blank lines (TokushuLineKbn 3, printed whatever the balance: ZeroOutputKbn '1'; no name or amount, .5.vb ProcGassan),
+-- which the two-column balance sheet copies to pad its shorter side (.5.vb ProcKanjoshiki, .7.vb InsertRowToZandakaData: it
+-- inserts the copies before the last two lines of the assets and the last three of the liabilities): those lines, closing
+-- each side; as every line, each quotes an account or total (the view joins a line to it; ProcGassan filters on its
+-- element YosoKbn): the compound-entry account 999, which holds no balance (a quoted total would be read by the balance
+-- check, ZaiKsYosoShikibetsuBusinessLogic.CheckBalanceError, as the statement's own)
+INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+SELECT N'0001', 1, C.ChohyoNumber, L.HyoKbn, L.Renban, 0, N'0', N'P', N'0', N'0', N'0', N'0', N'1', N'0', 0, N'L', 3, 0, 0, 1, N'zai01', N'2026-04-01'
+  FROM (SELECT 1 AS HyoKbn, 298 AS Renban UNION ALL SELECT 1, 299 UNION ALL SELECT 2, 497 UNION ALL SELECT 2, 498 UNION ALL SELECT 2, 499) AS L
+ CROSS JOIN (SELECT 7 AS ChohyoNumber UNION ALL SELECT 9) AS C;
+INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+SELECT N'0001', 1, C.ChohyoNumber, L.HyoKbn, L.Renban, N'1', N'0', K.KamokuNaibuID, K.KamokuCode, K.KamokuCodeChar, 1, N'zai01', N'2026-04-01'
+  FROM (SELECT 1 AS HyoKbn, 298 AS Renban UNION ALL SELECT 1, 299 UNION ALL SELECT 2, 497 UNION ALL SELECT 2, 498 UNION ALL SELECT 2, 499) AS L
+ CROSS JOIN (SELECT 7 AS ChohyoNumber UNION ALL SELECT 9) AS C
+ INNER JOIN M_ZaiKanjoKamoku AS K ON K.JimushoID = N'0001' AND K.NaibuID = 1 AND K.KamokuCode = 999;
 -- the range of the fixed-asset accounts whose deductions the statements clear (ProcGassan, .5.vb: it reads the accounts under
 -- the element RangeKoteishisanKashidaore, and a range with no account is Nothing): the tangible fixed assets' head 12
 -- (RangeYukeiKoteiShisan above)

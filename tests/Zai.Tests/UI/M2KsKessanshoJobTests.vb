@@ -11,7 +11,9 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' prints through 004 ZaiKsKessanshoOutputEdit; F12
 ''' closes the screen. With J02GtOutputJobTests' April voucher (普通預金 110,000 to 売上高) the balance sheet and the
 ''' income statement print its figures on the seeded lines of their report (7, the seeded paper's); with a voucher of
-''' 仮払消費税 (191, a consumption-tax element account) against 現金 the balance sheet prints that balance too.
+''' 仮払消費税 (191, a consumption-tax element account) against 現金 the balance sheet prints that balance too; with one of
+''' 現金 against 買掛金 (a liability, so the two-column sheet pads its shorter side with copies of its blank line) it prints
+''' the liability too.
 ''' </summary>
 <Collection("Database")>
 Public Class M2KsKessanshoJobTests
@@ -46,6 +48,9 @@ Public Class M2KsKessanshoJobTests
                 J02GtOutputJobTests.Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
                                               "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
                                               "VALUES ('0001', 1, 99931, 0, '0', 931, @p0, 10, 0, 8000, 8000, 0, 0, '0', '0', 0, '2', 1, 0, 8000, 8000, 0, 0, '0', '0', 0, '2', 8000, N'M2仮払消費税', 0, 1)", New Date(2026, 4, 10))
+                J02GtOutputJobTests.Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
+                                              "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
+                                              "VALUES ('0001', 1, 99932, 0, '0', 932, @p0, 1, 0, 5000, 5000, 0, 0, '0', '0', 0, '2', 4, 0, 5000, 5000, 0, 0, '0', '0', 0, '2', 5000, N'M2買掛金', 0, 1)", New Date(2026, 4, 10))
                 job.Run("mnuKsKessanshoInput", Sub(screen)
                                                    Assert.Equal("決算書作成・出力", screen.Text)
                                                    BMenuJob.Press(screen, 9)
@@ -54,7 +59,7 @@ Public Class M2KsKessanshoJobTests
                                                End Sub)
             Finally
                 J02GtOutputJobTests.DeleteVoucher(con)
-                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99931")
+                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (99931, 99932)")
             End Try
         End Using
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
@@ -63,12 +68,13 @@ Public Class M2KsKessanshoJobTests
         Assert.Equal("決算書を出力します。出力する帳表、出力の種類、金額単位を選んでください。", guide)
         Assert.True(closed, "F12 left the screen open")
         Dim printed As String() = Directory.GetFiles(dir, "ZaiKsKessanshoOutputEdit-*").Except(before).ToArray()
-        Assert.True(printed.Length = 1, "F9 printed " & printed.Length & " files")
+        Assert.True(printed.Length = 1, "F9 printed " & printed.Length & " files; messages: " & String.Join(" | ", job.Messages))
         Dim text As String = File.ReadAllText(printed(0))
         Assert.Contains("TextBox YakuinText1", text)
         Assert.Matches(New Regex(" KomonsakiName1: サンプル商事株式会社\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" KamokuName1: 普\s+通\s+預\s+金\r?\n(?:.*\r?\n)*?.* Kingaku: 121,000\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" KamokuName1: 仮\s+払\s+消\s+費\s+税\r?\n(?:.*\r?\n)*?.* Kingaku: 8,000\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" KamokuName1: 買\s+掛\s+金\r?\n(?:.*\r?\n)*?.* Kingaku: 5,000\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" KamokuNameL1: 売\s+上\s+高\r?\n(?:.*\r?\n)*?.* KingakuL: 110,000\r?$", RegexOptions.Multiline), text)
     End Sub
 
