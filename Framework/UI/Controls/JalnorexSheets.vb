@@ -23,7 +23,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             m_MSheet = TryCast(sheet, MultiRowSheet)
         End Sub
 
-        ''' <summary>Enter キーでコントロール間を移動するか</summary>
+        ''' <summary>Enter キーで次のセルへ移動するか(False: シートは Enter で移動しません)</summary>
         Public Property IsFocusMoveOnEnter As Boolean = True
         ''' <summary>Tab キーでコントロール間を移動するか</summary>
         Public Property IsMoveOnTab As Boolean = True
@@ -572,7 +572,9 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             If (keyData And (Keys.Control Or Keys.Alt)) <> Keys.None Then Return False
             Dim toControl As Boolean
             If key = Keys.Enter Then
-                toControl = controller.IsFocusMoveOnEnter
+                ' True: Enter moves the focus on to the next cell (past the last cell on to the next control);
+                ' False: the sheet does not move on Enter (the screen's own KeyDown moves the cell)
+                If Not controller.IsFocusMoveOnEnter Then Return True
             ElseIf key = Keys.Tab Then
                 toControl = controller.IsMoveOnTab OrElse Not controller.IsCellMoveOnTab
             Else
@@ -585,20 +587,24 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             End If
             Dim sheet As Sheet = TryCast(grid, Sheet)
             If sheet IsNot Nothing Then
+                Dim before As Position = sheet.ActivePosition
                 If key = Keys.Enter AndAlso down Then
                     sheet.KeyAction(If(shift, KeyAction.PreviousRow, KeyAction.NextRow))
                 Else
                     sheet.KeyAction(If(shift, KeyAction.BackwardCell, KeyAction.ForwardCell))
                 End If
+                If key = Keys.Enter AndAlso sheet.ActivePosition.Equals(before) AndAlso form IsNot Nothing Then form.SelectNextControl(grid, Not shift, True, True, True)
                 Return True
             End If
             Dim msheet As MultiRowSheet = TryCast(grid, MultiRowSheet)
             If msheet IsNot Nothing Then
+                Dim mBefore As MPosition = msheet.ActivePosition
                 If key = Keys.Enter AndAlso down Then
                     msheet.KeyAction(If(shift, MKeyAction.Up, MKeyAction.Down))
                 Else
                     msheet.KeyAction(If(shift, MKeyAction.PreviousCell, MKeyAction.NextCell))
                 End If
+                If key = Keys.Enter AndAlso msheet.ActivePosition.Equals(mBefore) AndAlso form IsNot Nothing Then form.SelectNextControl(grid, Not shift, True, True, True)
                 Return True
             End If
             Return False

@@ -117,6 +117,60 @@ Public Class J06KbJobTests
     End Sub
 
     ''' <summary>
+    ''' 06-32 資金繰: in the first month of 売上代金回収 1000 typed and Enter, then 2000 typed into the cell Enter went to (the next
+    ''' month, 横移動) and Enter; 確認 saves both, the screen opened again shows them.
+    ''' </summary>
+    <Fact>
+    Public Sub CashFlowTwoAmountsTypedWithEnterAreBothSaved()
+        Dim shownAgain As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            job.Run("mnuKbShikinguriInput", Sub(screen)
+                                                Dim sheet = DirectCast(screen.Controls.Find("shtShikinguriEntry", True).Single(), JalnorexSheetEx)
+                                                Dim view As DataGridView = sheet.Controls.OfType(Of DataGridView)().Single()
+                                                sheet.Focus()
+                                                sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(2, 0)
+                                                Application.DoEvents()
+                                                For Each amount As String In {"1000", "2000"}
+                                                    Dim target As Control = FocusedIn(screen)
+                                                    If target Is sheet OrElse sheet.Contains(target) Then
+                                                        ' typing into the grid's cell opens its edit box with the text
+                                                        sheet.EditState = True
+                                                        target = view.EditingControl
+                                                        target.Text = amount
+                                                    Else
+                                                        BMenuJob.Type(target, amount)
+                                                    End If
+                                                    target.PreProcessMessage(Message.Create(target.Handle, &H100, New IntPtr(CInt(Keys.Enter)), IntPtr.Zero))
+                                                    Application.DoEvents()
+                                                Next
+                                                DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                                Application.DoEvents()
+                                                Dim again As Form = job.Open("mnuKbShikinguriInput")
+                                                Dim sheetAgain = DirectCast(again.Controls.Find("shtShikinguriEntry", True).Single(), JalnorexSheetEx)
+                                                shownAgain = sheetAgain(2, 0).Text & " " & sheetAgain(3, 0).Text
+                                            End Sub)
+        Finally
+            Using con As SqlConnection = Connection.Create("Pap05DB")
+                con.Open()
+                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShikinGuri WHERE JimushoID = '0001' AND NaibuID = 1")
+            End Using
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("1,000 2,000", shownAgain)
+    End Sub
+
+    ''' <summary>The control the keyboard's keys go to.</summary>
+    Private Shared Function FocusedIn(ByVal parent As Control) As Control
+        For Each c As Control In parent.Controls
+            If c.Focused Then Return c
+            Dim inner As Control = FocusedIn(c)
+            If inner IsNot Nothing Then Return inner
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>
     ''' 06-41 経営分析資料 (its cover, named in the output style, then its survey 営業内容調べ with April's sales, 110 thousand,
     ''' in its first line) and 06-42 決算書項目内容 (the voucher's 121,000, its tax with it, under 流動資産 and 110,000 under 経常損益, the total accounts
     ''' 普通預金 and 売上高 total into; with April's purchases of goods 30,000 from the deposit and of a building 50,000 on
