@@ -1,4 +1,4 @@
-﻿Imports System.ComponentModel
+Imports System.ComponentModel
 Imports GrapeCity.Win.Input
 
 Namespace Jalnorex.Ixvorio.Framework.UI
