@@ -396,9 +396,10 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                 Return
             End If
             ' 整数部は入力の書式(Format)の桁(# と 0)の数まで入ります(書式 "##" の日に 3 桁目は入りません)
-            If Char.IsDigit(e.KeyChar) AndAlso Format IsNot Nothing AndAlso Format.Pattern.Split("."c)(0).Count(Function(c) c = "#"c OrElse c = "0"c) > 0 Then
+            Dim places As Integer = If(Format Is Nothing, 0, Format.Pattern.Split("."c)(0).Count(Function(c) c = "#"c OrElse c = "0"c))
+            If Char.IsDigit(e.KeyChar) AndAlso places > 0 Then
                 Dim t As String = Me.Text.Remove(Me.SelectionStart, Me.SelectionLength).Insert(Me.SelectionStart, e.KeyChar)
-                e.Handled = t.Split("."c)(0).Count(Function(c) Char.IsDigit(c)) > Format.Pattern.Split("."c)(0).Count(Function(c) c = "#"c OrElse c = "0"c)
+                e.Handled = t.Split("."c)(0).Count(Function(c) Char.IsDigit(c)) > places
                 If e.Handled Then Return
             End If
             MyBase.OnKeyPress(e)
