@@ -1,8 +1,5 @@
 Imports System.Data.SqlClient
-Imports System.Threading
 Imports Jalnorex.Ixvorio.Framework.DataAccess
-Imports Jalnorex.Ixvorio.Framework.UI
-Imports Jalnorex.Ixvorio.Zai.Fw.UI
 
 ''' <summary>
 ''' The voucher erase job of 019 (mnuSpShiwakeErase, frmZaiSpShiwakeErase): with "deleted vouchers" and "all
@@ -18,7 +15,7 @@ Public Class M4SpShiwakeEraseJobTests
     <Fact>
     Public Sub F10ErasesTheDeletedVouchersOnly()
         Dim left As New List(Of Integer)()
-        Dim errors As New List(Of String)()
+        Dim job As New BMenuJob(Function(f) False)
         Using con As SqlConnection = Connection.Create("Pap05DB")
             con.Open()
             Try
@@ -26,43 +23,12 @@ Public Class M4SpShiwakeEraseJobTests
                     Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES (@p0, @p1, @p2, @p3, '0', @p4, 1, 500, 5, 500, 500)",
                          "0001", 1, v.Serial, v.Deleted, New Date(2026, 4, 20))
                 Next
-                UiThread.Run(Sub()
-                                 Dim onError As ThreadExceptionEventHandler = Sub(s, e) errors.Add(e.Exception.ToString())
-                                 AddHandler Application.ThreadException, onError
-                                 Dim menu As frmZaiFwMenu = Program.CreateMenu()
-                                 Dim opened As Form = Nothing
-                                 Dim answer As New System.Windows.Forms.Timer() With {.Interval = 1}
-                                 AddHandler answer.Tick, Sub(s, e) ClickYes()
-                                 Try
-                                     menu.Show()
-                                     Application.DoEvents()
-                                     Dim before As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
-                                     FormController.Instance.Open("frmZaiSpShiwakeErase", menu, Nothing)
-                                     Application.DoEvents()
-                                     opened = Application.OpenForms.Cast(Of Form)().First(Function(f) Not before.Contains(f) AndAlso f.Name = "frmZaiSpShiwakeErase")
-                                     DirectCast(opened.Controls.Find("optEraseObject1", True).Single(), RadioButton).Checked = True
-                                     DirectCast(opened.Controls.Find("optAllDelete0", True).Single(), RadioButton).Checked = True
-                                     ' The start question (Zai_Con_DenpyoClearStart) is answered Yes, as the user does.
-                                     AddHandler Application.Idle, AddressOf OnIdle
-                                     answer.Start()
-                                     ' The test host closes any message box it sees; if it beat the Yes above, the screen stays open
-                                     ' and F10 is pressed again (the screen closes itself once the job is done).
-                                     For attempt As Integer = 1 To 5
-                                         DirectCast(opened.Controls.Find("uclBaseFunction", True).Single(), JalnorexFunctionControl).PerformFunctionKey(10, False)
-                                         Application.DoEvents()
-                                         If opened.IsDisposed Then Exit For
-                                     Next
-                                 Finally
-                                     answer.Stop()
-                                     RemoveHandler Application.Idle, AddressOf OnIdle
-                                     If opened IsNot Nothing AndAlso Not opened.IsDisposed Then opened.Close()
-                                     Application.DoEvents()
-                                     If opened IsNot Nothing AndAlso Not opened.IsDisposed Then opened.Dispose()
-                                     menu.Close()
-                                     Application.DoEvents()
-                                     RemoveHandler Application.ThreadException, onError
-                                 End Try
-                             End Sub)
+                ' The start question (Zai_Con_DenpyoClearStart) is answered Yes, as the user does.
+                job.Run("mnuSpShiwakeErase", Sub(screen)
+                                                 DirectCast(screen.Controls.Find("optEraseObject1", True).Single(), RadioButton).PerformClick()
+                                                 DirectCast(screen.Controls.Find("optAllDelete0", True).Single(), RadioButton).PerformClick()
+                                                 BMenuJob.Press(screen, 10)
+                                             End Sub)
                 Using cmd As New SqlCommand("SELECT SerialNumber FROM M_ZaiShiwakeDenpyo WHERE JimushoID = @p0 AND NaibuID = @p1 AND SerialNumber IN (@p2, @p3)", con)
                     cmd.Parameters.AddWithValue("@p0", "0001")
                     cmd.Parameters.AddWithValue("@p1", 1)
@@ -78,21 +44,8 @@ Public Class M4SpShiwakeEraseJobTests
                 Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = @p0 AND NaibuID = @p1 AND SerialNumber IN (@p2, @p3)", "0001", 1, LiveSerial, DeletedSerial)
             End Try
         End Using
-        Assert.Empty(errors)
+        Assert.Empty(job.Errors)
         Assert.Equal(New Integer() {LiveSerial}, left.ToArray())
-    End Sub
-
-    Private Shared Sub OnIdle(sender As Object, e As EventArgs)
-        ClickYes()
-    End Sub
-
-    ''' <summary>Presses Yes on an open modal Yes/No message box.</summary>
-    Private Shared Sub ClickYes()
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-            If Not f.Modal Then Continue For
-            Dim yes As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes OrElse b.Text = "Yes")
-            If yes IsNot Nothing Then yes.PerformClick()
-        Next
     End Sub
 
     Private Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)
