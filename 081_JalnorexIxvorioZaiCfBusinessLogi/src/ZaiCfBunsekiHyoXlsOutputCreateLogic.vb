@@ -268,13 +268,11 @@ Public Class ZaiCfBunsekiHyoXlsOutputCreateLogic
         If cfKamokuZandaka.Length > 0 Then
             repDetail.TokiZaimukatsudoCF = NullReplace.NDec(cfKamokuZandaka(0).NZandaka)
         End If
-        ' Category "5" fills the increase field and category "6" fills the opening-balance
-        ' field. The same pairing is used for all three periods.
-        cfKamokuZandaka = cfKamokuZandakaData.M_ZaiCfBunsekiZandaka.Select("BunsekiKbn = " & BunsekiKbnGo & " AND MidashiMeisaiKbn <> 0 AND Kikbn = " & Zai_Kikbn_TD, "DisplayOrder DESC")
+        cfKamokuZandaka = cfKamokuZandakaData.M_ZaiCfBunsekiZandaka.Select("BunsekiKbn = " & BunsekiKbnRoku & " AND MidashiMeisaiKbn <> 0 AND Kikbn = " & Zai_Kikbn_TD, "DisplayOrder DESC")
         If cfKamokuZandaka.Length > 0 Then
             repDetail.TokiGenkinYokinZokagaku = cfKamokuZandaka(0).Zandaka
         End If
-        cfKamokuZandaka = cfKamokuZandakaData.M_ZaiCfBunsekiZandaka.Select("BunsekiKbn = " & BunsekiKbnRoku & " AND MidashiMeisaiKbn <> 0 AND Kikbn = " & Zai_Kikbn_TD, "DisplayOrder DESC")
+        cfKamokuZandaka = cfKamokuZandakaData.M_ZaiCfBunsekiZandaka.Select("BunsekiKbn = " & BunsekiKbnGo & " AND MidashiMeisaiKbn <> 0 AND Kikbn = " & Zai_Kikbn_TD, "DisplayOrder DESC")
         If cfKamokuZandaka.Length > 0 Then
             repDetail.TokiGenkinYokinKishuZandaka = cfKamokuZandaka(0).Zandaka
         End If
@@ -291,11 +289,11 @@ Public Class ZaiCfBunsekiHyoXlsOutputCreateLogic
         If cfKamokuZandaka.Length > 0 Then
             repDetail.ZenkiZaimukatsudoCF = cfKamokuZandaka(0).Zandaka
         End If
-        cfKamokuZandaka = cfKamokuZandakaData.M_ZaiCfBunsekiZandaka.Select("BunsekiKbn = " & BunsekiKbnGo & " AND MidashiMeisaiKbn <> 0 AND Kikbn = " & Zai_Kikbn_ZD, "DisplayOrder DESC")
+        cfKamokuZandaka = cfKamokuZandakaData.M_ZaiCfBunsekiZandaka.Select("BunsekiKbn = " & BunsekiKbnRoku & " AND MidashiMeisaiKbn <> 0 AND Kikbn = " & Zai_Kikbn_ZD, "DisplayOrder DESC")
         If cfKamokuZandaka.Length > 0 Then
             repDetail.ZenkiGenkinYokinZokagaku = cfKamokuZandaka(0).Zandaka
         End If
-        cfKamokuZandaka = cfKamokuZandakaData.M_ZaiCfBunsekiZandaka.Select("BunsekiKbn = " & BunsekiKbnRoku & " AND MidashiMeisaiKbn <> 0 AND Kikbn = " & Zai_Kikbn_ZD, "DisplayOrder DESC")
+        cfKamokuZandaka = cfKamokuZandakaData.M_ZaiCfBunsekiZandaka.Select("BunsekiKbn = " & BunsekiKbnGo & " AND MidashiMeisaiKbn <> 0 AND Kikbn = " & Zai_Kikbn_ZD, "DisplayOrder DESC")
         If cfKamokuZandaka.Length > 0 Then
             repDetail.ZenkiGenkinYokinKishuZandaka = cfKamokuZandaka(0).Zandaka
         End If
@@ -312,11 +310,11 @@ Public Class ZaiCfBunsekiHyoXlsOutputCreateLogic
         If cfKamokuZandaka.Length > 0 Then
             repDetail.ZenzenkiZaimukatsudoCF = cfKamokuZandaka(0).Zandaka
         End If
-        cfKamokuZandaka = cfKamokuZandakaData.M_ZaiCfBunsekiZandaka.Select("BunsekiKbn = " & BunsekiKbnGo & " AND MidashiMeisaiKbn <> 0 AND Kikbn = " & Zai_Kikbn_ZZD, "DisplayOrder DESC")
+        cfKamokuZandaka = cfKamokuZandakaData.M_ZaiCfBunsekiZandaka.Select("BunsekiKbn = " & BunsekiKbnRoku & " AND MidashiMeisaiKbn <> 0 AND Kikbn = " & Zai_Kikbn_ZZD, "DisplayOrder DESC")
         If cfKamokuZandaka.Length > 0 Then
             repDetail.ZenzenkiGenkinYokinZokagaku = cfKamokuZandaka(0).Zandaka
         End If
-        cfKamokuZandaka = cfKamokuZandakaData.M_ZaiCfBunsekiZandaka.Select("BunsekiKbn = " & BunsekiKbnRoku & " AND MidashiMeisaiKbn <> 0 AND Kikbn = " & Zai_Kikbn_ZZD, "DisplayOrder DESC")
+        cfKamokuZandaka = cfKamokuZandakaData.M_ZaiCfBunsekiZandaka.Select("BunsekiKbn = " & BunsekiKbnGo & " AND MidashiMeisaiKbn <> 0 AND Kikbn = " & Zai_Kikbn_ZZD, "DisplayOrder DESC")
         If cfKamokuZandaka.Length > 0 Then
             repDetail.ZenzenkiGenkinYokinKishuZandaka = cfKamokuZandaka(0).Zandaka
         End If

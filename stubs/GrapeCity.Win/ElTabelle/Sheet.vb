@@ -1166,8 +1166,9 @@ Namespace GrapeCity.Win.ElTabelle
             RefreshView()
         End Sub
 
-        ''' <summary>Copies the range's cells to the block starting at the destination: values, and with
-        ''' All / ValueAttributesAndLayout also editor, colours, lock and alignment</summary>
+        ''' <summary>Copies the range's cells to the block starting at the destination: values, with
+        ''' ValueAttributesAndLayout also editor, colours, lock and alignment; All carries those cell settings alone
+        ''' (05-31's 行挿入 lays the settings of the row below onto its new blank row, then locks that row as blank)</summary>
         Public Sub Copy(ByVal source As Range, ByVal destination As Position, Optional ByVal mode As DataTransferMode = DataTransferMode.Data)
             Dim withStyle As Boolean = (mode = DataTransferMode.All OrElse mode = DataTransferMode.ValueAttributesAndLayout)
             Dim values As New List(Of Tuple(Of Integer, Integer, Cell))()
@@ -1181,7 +1182,7 @@ Namespace GrapeCity.Win.ElTabelle
                 If r >= m_MaxRows OrElse c >= m_MaxColumns Then Continue For
                 Dim src As Cell = v.Item3
                 Dim dst As Cell = GetCell(r, c)
-                dst.Value = If(src Is Nothing, Nothing, src.Value)
+                If mode <> DataTransferMode.All Then dst.Value = If(src Is Nothing, Nothing, src.Value)
                 If withStyle AndAlso src IsNot Nothing Then
                     dst.Editor = src.Editor : dst.BackColor = src.BackColor : dst.ForeColor = src.ForeColor
                     dst.Lock = src.Lock : dst.Enabled = src.Enabled : dst.CanActivate = src.CanActivate

@@ -5,8 +5,9 @@ Imports Jalnorex.Ixvorio.Framework.UI
 ''' <summary>
 ''' The department registration of 060 (05-31 mnuBmInput, frmZaiBmInput), offered with the client's department management
 ''' on: a department typed into the first row (階層 0, コード, 部門名), 行追加 (F6) takes the cursor to the next blank row
-''' (as its code does while the sheet has one) and keeps its caption, a second department typed there, and 確認 saves
-''' both (M_CmmZaiKomonsakiBumonInfo) and closes the screen.
+''' (as its code does while the sheet has one) and keeps its caption, a second department typed there, 行挿入 (F7) on it
+''' puts an empty row in its place (the department moves one row down), and 確認 saves both (M_CmmZaiKomonsakiBumonInfo)
+''' and closes the screen.
 ''' The departments are the test's own and removed at the end.
 ''' </summary>
 <Collection("Database")>
@@ -16,6 +17,7 @@ Public Class BBmInputJobTests
     Public Sub TypedDepartmentsAreAddedAndSaved()
         Dim caption As String = Nothing
         Dim rowAfterF6 As Integer = -1
+        Dim shownAfterF7 As String = Nothing
         Dim stored As New List(Of String)()
         Dim job As New BMenuJob(Function(f) False)
         Dim departments As Object()() = New Object()() {New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}}
@@ -30,6 +32,9 @@ Public Class BBmInputJobTests
                                       rowAfterF6 = sheet.ActivePosition.Row
                                       caption = DirectCast(screen.Controls.Find("uclBaseFunction", True).Single(), JalnorexFunctionControl).F6KeyText
                                       TypeRow(sheet, sheet.ActivePosition.Row, "B32", "B32管理")
+                                      BMenuJob.Press(screen, 7)
+                                      Dim view As DataGridView = BMenuJob.GridView(sheet)
+                                      shownAfterF7 = String.Join("|", {0, 1, 10}.Select(Function(c) Convert.ToString(view(c, 1).FormattedValue) & "/" & Convert.ToString(view(c, 2).FormattedValue)))
                                       DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
                                       Application.DoEvents()
                                   End Sub)
@@ -55,6 +60,7 @@ Public Class BBmInputJobTests
         Assert.Empty(job.Errors)
         Assert.Equal(1, rowAfterF6)
         Assert.Equal("行追加", caption)
+        Assert.Equal("/0|/B32|/B32管理", shownAfterF7)
         Assert.Equal(New String() {"B31 B31営業 0", "B32 B32管理 0"}, stored.ToArray())
     End Sub
 
