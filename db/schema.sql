@@ -5337,6 +5337,12 @@ GO
 -- reads it (KazeiKbn '0' and no tax calculation for the exempt, MenzeiShohizeiCalcKbn). Each side's rate and its name come from
 -- M_ZaiZeiritsu for the voucher's date, as the voucher search (routines.sql) takes them. The typed set's other columns (tax
 -- and invoice names, output tax amounts, notes) are not in it: how the original view derived them is not in the code.
+-- A voucher that keeps its outside tax (IsZeigakuDenpyoOmit, a side of InputKbn 1, none of 2) stands as two rows, the typed
+-- set's IsZeinukiSeparation (its readers sort by SerialNumber, IsZeinukiSeparation): the voucher with its tax columns 0, and
+-- per taxed side and tax column a row of that tax (IsZeinukiSeparation 1) between the 仮受/仮払消費税 account on the taxed
+-- side (as UF_ZaiFwGetShiwakeTsukiMeisai finds it) and the other side's account. So its readers that post each row's own
+-- amounts and own tax columns (084 ZaiSwNikkeiHyoBusinessLogic, 051 ZaiHjNenkanShukeiOutputCreateLogic, 012
+-- ZaiKsKessanHokokushoDac's Kingaku) give the counter side the tax as 031 and 046 do.
 CREATE VIEW V_ZaiShiwakeDenpyoOutput AS
 SELECT D.*,
        RK.KamokuCode AS KariKamokuCode, RK.KamokuCodeChar AS KariKamokuCodeChar, RK.KamokuName AS KariKamokuName,
@@ -5351,7 +5357,43 @@ SELECT D.*,
        D.KariHasseigaku AS OutputKariKingaku, D.KashiHasseigaku AS OutputKashiKingaku,
        CAST(CASE WHEN KI.KazeiKbn = '0' AND ISNULL(BI.MenzeiShohizeiCalcKbn, 0) = 0 THEN 1 ELSE 0 END AS bit) AS IsMenzei,
        RZ.Zeiritsu AS KariZeiritsu, RZ.ZeiritsuName AS KariZeiritsuName, SZ.Zeiritsu AS KashiZeiritsu, SZ.ZeiritsuName AS KashiZeiritsuName
-  FROM M_ZaiShiwakeDenpyo AS D
+  FROM (SELECT JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, NaibuTorihikiKbn, InputSortNumber, DenpyoNumber, DenpyoDate,
+               KariKamokuNaibuID, KariHojoNaibuID, KariBumonNaibuID, KariKingaku, KariHasseigaku,
+               CASE WHEN IsZeigakuDenpyoOmit = 1 AND (KariInputKbn = '1' OR KashiInputKbn = '1') AND ISNULL(KariInputKbn, '') <> '2' AND ISNULL(KashiInputKbn, '') <> '2' THEN 0 ELSE KariKariUkeShohizei END AS KariKariUkeShohizei,
+               CASE WHEN IsZeigakuDenpyoOmit = 1 AND (KariInputKbn = '1' OR KashiInputKbn = '1') AND ISNULL(KariInputKbn, '') <> '2' AND ISNULL(KashiInputKbn, '') <> '2' THEN 0 ELSE KariKariBaraiShohizei END AS KariKariBaraiShohizei,
+               KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn,
+               KashiKamokuNaibuID, KashiHojoNaibuID, KashiBumonNaibuID, KashiKingaku, KashiHasseigaku,
+               CASE WHEN IsZeigakuDenpyoOmit = 1 AND (KariInputKbn = '1' OR KashiInputKbn = '1') AND ISNULL(KariInputKbn, '') <> '2' AND ISNULL(KashiInputKbn, '') <> '2' THEN 0 ELSE KashiKariUkeShohizei END AS KashiKariUkeShohizei,
+               CASE WHEN IsZeigakuDenpyoOmit = 1 AND (KariInputKbn = '1' OR KashiInputKbn = '1') AND ISNULL(KariInputKbn, '') <> '2' AND ISNULL(KashiInputKbn, '') <> '2' THEN 0 ELSE KashiKariBaraiShohizei END AS KashiKariBaraiShohizei,
+               KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, KakuninMarkNaibuID, InputStyleKbn, ModeKbn,
+               KariShohizeiSeikyuKbn, KashiShohizeiSeikyuKbn, RowVersion, LastUpdateUserID, LastUpdateTime, TokureiName, IsZeigakuOverWrite,
+               IsZeigakuDenpyoOmit, CAST(0 AS bit) AS IsZeinukiSeparation
+          FROM M_ZaiShiwakeDenpyo
+        UNION ALL
+        SELECT JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, NaibuTorihikiKbn, InputSortNumber, DenpyoNumber, DenpyoDate,
+               CASE WHEN TaxOnKari = 1 THEN TaxKamokuNaibuID ELSE KariKamokuNaibuID END, CASE WHEN TaxOnKari = 1 THEN 0 ELSE KariHojoNaibuID END,
+               KariBumonNaibuID, Tax, Tax, 0, 0, '0', '0', 0, KariSeikyuKbn,
+               CASE WHEN TaxOnKari = 0 THEN TaxKamokuNaibuID ELSE KashiKamokuNaibuID END, CASE WHEN TaxOnKari = 0 THEN 0 ELSE KashiHojoNaibuID END,
+               KashiBumonNaibuID, Tax, Tax, 0, 0, '0', '0', 0, KashiSeikyuKbn, Tax, Tekiyo, KakuninMarkNaibuID, InputStyleKbn, ModeKbn,
+               KariShohizeiSeikyuKbn, KashiShohizeiSeikyuKbn, RowVersion, LastUpdateUserID, LastUpdateTime, TokureiName, IsZeigakuOverWrite,
+               CAST(0 AS bit), CAST(1 AS bit)
+          FROM (SELECT X.*, (SELECT TOP 1 K.KamokuNaibuID
+                               FROM M_ZaiYosoShikibetsu AS Y
+                               JOIN M_ZaiKanjoKamoku AS K ON K.JimushoID = Y.JimushoID AND K.NaibuID = X.NaibuID AND K.YosoKbn LIKE Y.YosoKbn + '%'
+                              WHERE Y.JimushoID = X.JimushoID AND Y.KamokuKbn = '0' AND Y.YosoShikibetsuID = X.TaxYoso
+                              ORDER BY Y.YosoKbn, K.KamokuCodeChar) AS TaxKamokuNaibuID
+                  FROM (SELECT M.*, 1 AS TaxOnKari, 'KariukeShohizei' AS TaxYoso, M.KariKariUkeShohizei AS Tax FROM M_ZaiShiwakeDenpyo AS M
+                         WHERE M.KariInputKbn = '1' AND ISNULL(M.KariKariUkeShohizei, 0) <> 0
+                        UNION ALL
+                        SELECT M.*, 1, 'KaribaraiShohizei', M.KariKariBaraiShohizei FROM M_ZaiShiwakeDenpyo AS M
+                         WHERE M.KariInputKbn = '1' AND ISNULL(M.KariKariBaraiShohizei, 0) <> 0
+                        UNION ALL
+                        SELECT M.*, 0, 'KariukeShohizei', M.KashiKariUkeShohizei FROM M_ZaiShiwakeDenpyo AS M
+                         WHERE M.KashiInputKbn = '1' AND ISNULL(M.KashiKariUkeShohizei, 0) <> 0
+                        UNION ALL
+                        SELECT M.*, 0, 'KaribaraiShohizei', M.KashiKariBaraiShohizei FROM M_ZaiShiwakeDenpyo AS M
+                         WHERE M.KashiInputKbn = '1' AND ISNULL(M.KashiKariBaraiShohizei, 0) <> 0) AS X
+                 WHERE X.IsZeigakuDenpyoOmit = 1 AND (X.KariInputKbn = '1' OR X.KashiInputKbn = '1') AND ISNULL(X.KariInputKbn, '') <> '2' AND ISNULL(X.KashiInputKbn, '') <> '2') AS T) AS D
   LEFT JOIN M_CmmKomonsakiInfo AS KI ON KI.JimushoID = D.JimushoID AND KI.NaibuID = D.NaibuID
   LEFT JOIN M_ZaiBasicInfo AS BI ON BI.JimushoID = D.JimushoID AND BI.NaibuID = D.NaibuID
   LEFT JOIN M_ZaiKanjoKamoku AS RK ON RK.JimushoID = D.JimushoID AND RK.NaibuID = D.NaibuID AND RK.KamokuNaibuID = D.KariKamokuNaibuID

@@ -342,17 +342,21 @@ Public Class J02SwJobTests
 
     ''' <summary>
     ''' 02-37: with 27 May typed and 再集計 pressed, the grid lists the accounts with the day's voucher (普通預金 6,543 to
-    ''' 現金, the test's own) in the debit column of 131 and the credit column of 111.
+    ''' 現金, the test's own) in the debit column of 131 and the credit column of 111. With a second voucher of the day that
+    ''' keeps its tax in it, as 02-31 saves 普通預金 to 売上高 110,000 at 10% outside tax (11,000 on the credit side), the
+    ''' day's debits and credits shown add up to the same.
     ''' </summary>
     <Fact>
     Public Sub DailyTotalsRecountTheTypedDay()
-        Dim debit As String = Nothing, credit As String = Nothing, header As String = Nothing
+        Dim debit As String = Nothing, credit As String = Nothing, header As String = Nothing, totals As String = Nothing
         Dim job As New BMenuJob(Function(f) False)
         Using con As SqlConnection = Connection.Create("Pap05DB")
             con.Open()
             Try
                 J02GtOutputJobTests.Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, Kingaku, Tekiyo) " &
                                               "VALUES ('0001', 1, 99022, 0, '0', @p0, 2, 0, 6543, 6543, 1, 0, 6543, 6543, 6543, N'nikkei')", New Date(2026, 5, 27))
+                J02GtOutputJobTests.Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KashiKamokuNaibuID, KashiHojoNaibuID, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, Kingaku, Tekiyo, IsZeigakuDenpyoOmit) " &
+                                              "VALUES ('0001', 1, 99023, 0, '0', @p0, 2, 0, 110000, 0, 0, '0', 5, 0, 110000, 11000, 0, '1', 110000, N'nikkei', 1)", New Date(2026, 5, 27))
                 job.Run("mnuSwNikkeiHyo", Sub(screen)
                                               TypeInto(screen.Controls.Find("txtTsuki", True).Single(), "5")
                                               TypeInto(screen.Controls.Find("txtDay", True).Single(), "27")
@@ -360,19 +364,24 @@ Public Class J02SwJobTests
                                               Application.DoEvents()
                                               Dim sheet = DirectCast(screen.Controls.Find("dgdNikkeiHyo", True).Single(), JalnorexMultiRowSheetEx)
                                               header = sheet.Template.ColumnHeaders(3, 0).Text
+                                              Dim debits As Decimal, credits As Decimal
                                               For r As Integer = 0 To sheet.MaxMRows - 1
                                                   If sheet(r, 0, 0).Text = "131" Then debit = sheet(r, 3, 0).Text
                                                   If sheet(r, 0, 0).Text = "111" Then credit = sheet(r, 4, 0).Text
+                                                  If sheet(r, 3, 0).Text <> "" Then debits += Decimal.Parse(sheet(r, 3, 0).Text, Globalization.NumberStyles.Number)
+                                                  If sheet(r, 4, 0).Text <> "" Then credits += Decimal.Parse(sheet(r, 4, 0).Text, Globalization.NumberStyles.Number)
                                               Next
+                                              totals = String.Format("{0:#,0} {1:#,0}", debits, credits)
                                           End Sub)
             Finally
-                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99022")
+                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (99022, 99023)")
             End Try
         End Using
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
         Assert.Equal("借方", header)
-        Assert.Equal("6,543", debit)
+        Assert.Equal("127,543", debit)
         Assert.Equal("6,543", credit)
+        Assert.Equal("127,543 127,543", totals)
     End Sub
 
     ''' <summary>
