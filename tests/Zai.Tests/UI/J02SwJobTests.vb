@@ -154,7 +154,7 @@ Public Class J02SwJobTests
     ''' <summary>
     ''' 02-31 with the account guide shown (the client's 機能選択 setting): at the debit account box of a voucher typed key by
     ''' key (No. 78, 4/10) the 勘定科目一覧 lists each group's first account, code and name, under its label (資産科目 111 現金,
-    ''' 負債・純資産科目 311 買掛金, 費用科目 611 仕入高), with no header row of its own.
+    ''' 負債・純資産科目 311 買掛金, 費用科目 611 仕入高, 収益科目 511 売上高), with no header row of its own.
     ''' </summary>
     <Fact>
     Public Sub AccountGuideListsTheAccountsUnderTheirGroups()
@@ -177,7 +177,7 @@ Public Class J02SwJobTests
             Db.Exec("DELETE FROM T_FwkExclusion WHERE JimushoID = '0001' AND NaibuID = 1 AND DetailesFuncID = 'ZaiF'")
         End Try
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
-        Assert.Equal("資産科目=111,資産科目=現金,負債・純資産科目=311,負債・純資産科目=買掛金,費用科目=611,費用科目=仕入高", accounts)
+        Assert.Equal("資産科目=111,資産科目=現金,負債・純資産科目=311,負債・純資産科目=買掛金,費用科目=611,費用科目=仕入高,収益科目=511,収益科目=売上高", accounts)
     End Sub
 
     ''' <summary>
@@ -198,7 +198,7 @@ Public Class J02SwJobTests
                                                                                                                          ClickMonth(screen.Controls.Find("Button1", True).Single())
                                                                                                                      End If
                                                                                                                      Keyboard(screen, "79~4~10~131~511~120000~")
-                                                                                                                     DoubleClickFirstRow(screen, "shtRensoTekiyo", "商品売上")
+                                                                                                                     DoubleClickShown(screen, "shtRensoTekiyo", "商品売上")
                                                                                                                      typed = screen.Controls.Find("uclTekiyo", True).Single().Text
                                                                                                                      screen.Close()
                                                                                                                      Application.DoEvents()
@@ -230,7 +230,7 @@ Public Class J02SwJobTests
                                                                                                                         ClickMonth(screen.Controls.Find("Button1", True).Single())
                                                                                                                     End If
                                                                                                                     Keyboard(screen, "80~4~10~")
-                                                                                                                    DoubleClickFirstRow(screen, "shtKamoku", "現金")
+                                                                                                                    DoubleClickShown(screen, "shtKamoku", "現金")
                                                                                                                     typed = screen.Controls.Find("uclKariKamokuCode", True).Single().Text
                                                                                                                     screen.Close()
                                                                                                                     Application.DoEvents()
@@ -245,13 +245,47 @@ Public Class J02SwJobTests
     End Sub
 
     ''' <summary>
-    ''' The cell of a journal guide's first row that shows the given text, double-clicked with the mouse: the left button
+    ''' 02-31 with the tax guide shown: a voucher typed key by key (No. 81, 4/10, 131) and its debit 入力 box clicked shows the
+    ''' 消費税区分一覧表; its input kind 税抜き double-clicked with the mouse puts its code 1 into the 入力 box. The voucher is not
+    ''' confirmed.
+    ''' </summary>
+    <Fact>
+    Public Sub ADoubleClickedInputKindGoesIntoTheInputBox()
+        Dim typed As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            ClientSettings.Run({({"M_ZaiBasicInfo", "ShohizeiGuideDispKbn", 1})}, Sub()
+                                                                                      job.Run("mnuSwShiwakeInput", Sub(screen)
+                                                                                                                       Dim selector = screen.Controls.Find("GetsujiSelector1", True).Single()
+                                                                                                                       If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then
+                                                                                                                           ClickMonth(screen.Controls.Find("Button1", True).Single())
+                                                                                                                       End If
+                                                                                                                       Keyboard(screen, "81~4~10~131~")
+                                                                                                                       Dim box = screen.Controls.Find("uclKariInputKbn", True).Single()
+                                                                                                                       box.Select() ' the user clicks the passed-over 入力 box
+                                                                                                                       Application.DoEvents()
+                                                                                                                       DoubleClickShown(screen, "shtShohizei", "税抜き")
+                                                                                                                       typed = box.Text
+                                                                                                                       screen.Close()
+                                                                                                                       Application.DoEvents()
+                                                                                                                   End Sub)
+                                                                                  End Sub)
+        Finally
+            Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND DenpyoNumber = 81")
+            Db.Exec("DELETE FROM T_FwkExclusion WHERE JimushoID = '0001' AND NaibuID = 1 AND DetailesFuncID = 'ZaiF'")
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("1", typed)
+    End Sub
+
+    ''' <summary>
+    ''' The first cell of a journal guide's list that shows the given text, double-clicked with the mouse: the left button
     ''' pressed and released twice over it through the list's mouse messages, the second press a double-click.
     ''' </summary>
-    Private Shared Sub DoubleClickFirstRow(screen As Form, name As String, text As String)
+    Private Shared Sub DoubleClickShown(screen As Form, name As String, text As String)
         Dim view As DataGridView = BMenuJob.GridView(screen.Controls.Find(name, True).Single(Function(g) g.Visible))
-        Dim cell As DataGridViewCell = view.Rows(0).Cells.Cast(Of DataGridViewCell)().Single(Function(c) CStr(c.FormattedValue) = text)
-        Dim box As System.Drawing.Rectangle = view.GetCellDisplayRectangle(cell.ColumnIndex, 0, False)
+        Dim cell As DataGridViewCell = view.Rows.Cast(Of DataGridViewRow)().SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell)()).First(Function(c) CStr(c.FormattedValue) = text)
+        Dim box As System.Drawing.Rectangle = view.GetCellDisplayRectangle(cell.ColumnIndex, cell.RowIndex, False)
         Dim at As New System.Drawing.Point(box.X + box.Width \ 2, box.Y + box.Height \ 2)
         Cursor.Position = view.PointToScreen(at)
         For Each msg As Integer In {&H201, &H202, &H203, &H202}
