@@ -65,6 +65,19 @@ Public Class ZaiFwImplantGuideBase
         End Set
     End Property
 
+    ''' <summary>
+    ''' Called from an editor's Leave after it unbound this guide because the guide didn't hold the focus: Mono raises
+    ''' Leave before the focus has moved, so a click into the guide's list read as leaving it for elsewhere. Once the
+    ''' focus has moved, the guide holding it with no target is bound back to the editor.
+    ''' </summary>
+    Public Sub BindBackAfterLeave(ByVal editor As System.Windows.Forms.Control)
+        editor.BeginInvoke(New System.Windows.Forms.MethodInvoker(Sub()
+                                                                      If Me.ContainsFocus And Me.TargetControl Is Nothing Then
+                                                                          Me.TargetControl = editor
+                                                                      End If
+                                                                  End Sub))
+    End Sub
+
     ''' <summary>ガイドの再構築を行わない場合、TRUE</summary>
     Public Property IsNotReBuildGuide() As Boolean
         Get

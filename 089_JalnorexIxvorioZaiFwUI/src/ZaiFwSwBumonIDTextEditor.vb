@@ -392,13 +392,7 @@ Public Class ZaiFwSwBumonIDTextEditor
         If Me.m_ParentForm.BumonGuide.ContainsFocus = False Then
             Me.m_ParentForm.BumonGuide.TargetControl = Nothing
         End If
-        ' Mono raises Leave before the focus has moved, so a click into the guide's list unbound
-        ' it above: once the focus has moved, the guide holding it with no target is bound back.
-        Me.BeginInvoke(New MethodInvoker(Sub()
-                                             If Me.m_ParentForm.BumonGuide.ContainsFocus And Me.m_ParentForm.BumonGuide.TargetControl Is Nothing Then
-                                                 Me.m_ParentForm.BumonGuide.TargetControl = Me
-                                             End If
-                                         End Sub))
+        Me.m_ParentForm.BumonGuide.BindBackAfterLeave(Me)
 
     End Sub
     

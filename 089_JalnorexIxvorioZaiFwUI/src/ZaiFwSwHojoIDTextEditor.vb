@@ -342,13 +342,7 @@ Public Partial Class ZaiFwSwHojoIDTextEditor
 
             m_ParentForm.HojoGuide.TargetControl = Nothing
         End If
-        ' Mono raises Leave before the focus has moved, so a click into the guide's list unbound
-        ' it above: once the focus has moved, the guide holding it with no target is bound back.
-        Me.BeginInvoke(New MethodInvoker(Sub()
-                                             If m_ParentForm.HojoGuide.ContainsFocus And m_ParentForm.HojoGuide.TargetControl Is Nothing Then
-                                                 m_ParentForm.HojoGuide.TargetControl = Me
-                                             End If
-                                         End Sub))
+        m_ParentForm.HojoGuide.BindBackAfterLeave(Me)
     End Sub
 
 #Region "Furigana_ResultString イベント"

@@ -325,13 +325,7 @@ Public Class ZaiFwSwInputKbnTextEditor
         If m_ParentForm.ShohizeiGuide.ContainsFocus = False Then
             m_ParentForm.ShohizeiGuide.TargetControl = Nothing
         End If
-        ' Mono raises Leave before the focus has moved, so a click into the guide's list unbound
-        ' it above: once the focus has moved, the guide holding it with no target is bound back.
-        Me.BeginInvoke(New MethodInvoker(Sub()
-                                             If m_ParentForm.ShohizeiGuide.ContainsFocus And m_ParentForm.ShohizeiGuide.TargetControl Is Nothing Then
-                                                 m_ParentForm.ShohizeiGuide.TargetControl = Me
-                                             End If
-                                         End Sub))
+        m_ParentForm.ShohizeiGuide.BindBackAfterLeave(Me)
     End Sub
 
     Private Sub txtInputKbn_Click(sender As Object, e As System.EventArgs) Handles txtInputKbn.Click

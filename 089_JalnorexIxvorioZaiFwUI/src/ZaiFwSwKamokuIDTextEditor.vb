@@ -356,13 +356,7 @@ Partial Public Class ZaiFwSwKamokuIDTextEditor
         If Not m_ParentForm.KamokuGuide.ContainsFocus Then
             m_ParentForm.KamokuGuide.TargetControl = Nothing
         End If
-        ' Mono raises Leave before the focus has moved, so a click into the guide's list unbound
-        ' it above: once the focus has moved, the guide holding it with no target is bound back.
-        Me.BeginInvoke(New MethodInvoker(Sub()
-                                             If m_ParentForm.KamokuGuide.ContainsFocus And m_ParentForm.KamokuGuide.TargetControl Is Nothing Then
-                                                 m_ParentForm.KamokuGuide.TargetControl = Me
-                                             End If
-                                         End Sub))
+        m_ParentForm.KamokuGuide.BindBackAfterLeave(Me)
     End Sub
 
     Private Sub txtKamokuCode_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtKamokuCode.Click

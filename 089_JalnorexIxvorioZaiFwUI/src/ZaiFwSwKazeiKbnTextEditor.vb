@@ -256,13 +256,7 @@ Public Property DBValue() As Object
         ' cleared, so a later pick cannot write into this box.
         If m_ParentForm.ShohizeiGuide.ContainsFocus Then Exit Sub
         m_ParentForm.ShohizeiGuide.TargetControl = Nothing
-        ' Mono raises Leave before the focus has moved, so a click into the guide's list unbound
-        ' it above: once the focus has moved, the guide holding it with no target is bound back.
-        Me.BeginInvoke(New MethodInvoker(Sub()
-                                             If m_ParentForm.ShohizeiGuide.ContainsFocus And m_ParentForm.ShohizeiGuide.TargetControl Is Nothing Then
-                                                 m_ParentForm.ShohizeiGuide.TargetControl = Me
-                                             End If
-                                         End Sub))
+        m_ParentForm.ShohizeiGuide.BindBackAfterLeave(Me)
     End Sub
 
     Private Sub txtKazeiKbn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtKazeiKbn.Click

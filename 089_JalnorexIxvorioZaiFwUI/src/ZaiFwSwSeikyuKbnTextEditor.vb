@@ -104,13 +104,7 @@ Public Class ZaiFwSwSeikyuKbnTextEditor
         If Me.m_ParentForm.ShohizeiGuide.ContainsFocus = False Then
             Me.m_ParentForm.ShohizeiGuide.TargetControl = Nothing
         End If
-        ' Mono raises Leave before the focus has moved, so a click into the guide's list unbound
-        ' it above: once the focus has moved, the guide holding it with no target is bound back.
-        Me.BeginInvoke(New MethodInvoker(Sub()
-                                             If Me.m_ParentForm.ShohizeiGuide.ContainsFocus And Me.m_ParentForm.ShohizeiGuide.TargetControl Is Nothing Then
-                                                 Me.m_ParentForm.ShohizeiGuide.TargetControl = Me
-                                             End If
-                                         End Sub))
+        Me.m_ParentForm.ShohizeiGuide.BindBackAfterLeave(Me)
 
     End Sub
 

@@ -331,13 +331,7 @@ Partial Public Class ZaiFwSwTannitsuJishoTextEditor
         If m_ParentForm.TannitsuJishoGuide.ContainsFocus = False Then
             m_ParentForm.TannitsuJishoGuide.TargetControl = Nothing
         End If
-        ' Mono raises Leave before the focus has moved, so a click into the guide's list unbound
-        ' it above: once the focus has moved, the guide holding it with no target is bound back.
-        Me.BeginInvoke(New MethodInvoker(Sub()
-                                             If m_ParentForm.TannitsuJishoGuide.ContainsFocus And m_ParentForm.TannitsuJishoGuide.TargetControl Is Nothing Then
-                                                 m_ParentForm.TannitsuJishoGuide.TargetControl = Me
-                                             End If
-                                         End Sub))
+        m_ParentForm.TannitsuJishoGuide.BindBackAfterLeave(Me)
     End Sub
 
     Private Sub txtShiwakeJisho_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtShiwakeJisho.KeyDown
