@@ -383,8 +383,11 @@ Namespace Infragistics.Win.UltraWinTabControl
             If TypeOf e.Control Is UltraTabSharedControlsPage Then e.Control.Visible = False
         End Sub
 
-        ''' <summary>Rebuilds the row of tab buttons</summary>
+        ''' <summary>Rebuilds the row of tab buttons; a clicked tab button holds the focus, so the selected tab's new button
+        ''' takes it (the old one, gone from the form, would keep the keyboard off the form)</summary>
         Friend Sub RefreshTabs()
+            Dim focused As Boolean = m_Header.ContainsFocus
+            Dim selected As Button = Nothing
             m_Header.SuspendLayout()
             m_Header.Controls.Clear()
             For Each t As UltraTab In Tabs
@@ -395,6 +398,7 @@ Namespace Infragistics.Win.UltraWinTabControl
                 If t Is m_SelectedTab Then
                     b.BackColor = If(ActiveTabAppearance IsNot Nothing AndAlso Not ActiveTabAppearance.BackColor.IsEmpty, ActiveTabAppearance.BackColor, SystemColors.Window)
                     b.Font = New Font(Me.Font, FontStyle.Bold)
+                    selected = b
                 Else
                     b.BackColor = SystemColors.Control
                 End If
@@ -402,6 +406,7 @@ Namespace Infragistics.Win.UltraWinTabControl
                 m_Header.Controls.Add(b)
             Next
             m_Header.ResumeLayout()
+            If focused AndAlso selected IsNot Nothing Then selected.Focus()
         End Sub
 
     End Class

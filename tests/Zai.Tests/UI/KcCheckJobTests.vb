@@ -48,12 +48,13 @@ Public Class KcCheckJobTests
     ''' the screen clears it), its 実行 clicked in the pattern grid (the cell then shows a tick), 当期 4/1 to 4/30 typed (the end day 30 typed again after a click
     ''' before its digits, which its two-digit box refuses) and F10 開始: the error list shows the
     ''' April sale of 110,000 under the pattern (voucher number and amount, with its separator), not the 50,000 one, and counts one voucher; its
-    ''' F9 output dialog shows its guide text.
+    ''' F9 output dialog shows its guide text; once it has closed, F12 from the keyboard closes the list and then the check screen.
     ''' </summary>
     <Fact>
     Public Sub F10ListsTheVoucherOfTheTickedPattern()
         Dim total As String = Nothing, pattern As String = Nothing
         Dim ticked As Boolean
+        Dim closed As String = Nothing
         Dim rows As New List(Of String)()
         Dim guide As String = Nothing
         Dim job As New BMenuJob(Function(f)
@@ -95,7 +96,10 @@ Public Class KcCheckJobTests
                                                            rows.Add(grid(r, 0, 0).Text & ":" & grid(r, 9, 0).Text)
                                                        Next
                                                        BMenuJob.Press(list, 9)
-                                                       list.Close() : Application.DoEvents()
+                                                       ' F12 from the keyboard closes the list, and then the check screen under it
+                                                       U2AcrossScreensTests.KeyToFocused(list, Keys.F12)
+                                                       U2AcrossScreensTests.KeyToFocused(screen, Keys.F12)
+                                                       closed = If(list.IsDisposed, "list ", "") & If(screen.IsDisposed, "screen", "")
                                                    End Sub)
         Finally
             PMsPage01JobTests.Exec("DELETE FROM M_ZaiShiwakeErrCheck WHERE JimushoID = '0001' AND NaibuID = 1")
@@ -105,6 +109,7 @@ Public Class KcCheckJobTests
         Assert.True(ticked, "the clicked 実行 cell doesn't show a tick")
         Assert.Equal("高額 1: 901:110,000", pattern & " " & total & ": " & String.Join(" ", rows))
         Assert.Equal("仕訳エラーチェックリストを出力します。出力する帳表、出力の種類と、チェック期間・実施ユーザ名・実施日時を出力するかを選んでください。", guide)
+        Assert.Equal("list screen", closed)
     End Sub
 
     ''' <summary>Whether the cell, as the view paints it, shows a tick: dark marks inside its check box (an empty box has none)</summary>

@@ -117,8 +117,8 @@ Public Class M4SpShosaiOutputSetteiJobTests
     End Sub
 
     ''' <summary>
-    ''' 13-61, 決算書's 設定, tab 3.損益計算書: the blank second account cell of the line of 611 仕入高 clicked and 511 typed
-    ''' with Enter, as the keyboard does, stays (the line's codes in order, 511 611); 閉じる (F12) and its question answered Yes store it:
+    ''' 13-61, 決算書's 設定, tab 3.損益計算書 clicked: the blank second account cell of the line of 611 仕入高 clicked and 511 typed
+    ''' with Enter where the keyboard is, stays (the line's codes in order, 511 611); 閉じる (F12) and its question answered Yes store it:
     ''' 設定 again shows 511 611 on the line, named after its first account (the seed's lines print the account's name, NameKbn 0).
     ''' </summary>
     <Fact>
@@ -127,19 +127,17 @@ Public Class M4SpShosaiOutputSetteiJobTests
         Dim job As New BMenuJob(Function(f)
                                     If f.Name <> "frmZaiSpChohyobetsuSettei" Then Return False
                                     Dim first As Boolean = row < 0
-                                    f.Controls.Find("mstHyoKbnName", True).Single().Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.OfType(Of Button)()).Single(Function(b) b.Text = "3.損益計算書").PerformClick()
-                                    Application.DoEvents()
+                                    ' the tab clicked with the mouse, as its user does (the clicked tab holds the focus)
+                                    Dim tab As Button = f.Controls.Find("mstHyoKbnName", True).Single().Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.OfType(Of Button)()).Single(Function(b) b.Text = "3.損益計算書")
+                                    MouseClick(tab, New System.Drawing.Rectangle(System.Drawing.Point.Empty, tab.Size))
                                     Dim sheet As JalnorexSheetEx = DirectCast(f.Controls.Find("shtChohyoInyoKamoku2", True).Single(), JalnorexSheetEx)
                                     If first Then
                                         row = Enumerable.Range(0, sheet.MaxRows).First(Function(r) sheet(4, r).Text = "611")
                                         Dim view As DataGridView = BMenuJob.GridView(sheet)
-                                        Dim cell As System.Drawing.Rectangle = view.GetCellDisplayRectangle(5, row, False)
-                                        Dim at As New IntPtr((cell.Y + cell.Height \ 2) << 16 Or (cell.X + cell.Width \ 2))
-                                        For Each msg As Integer In {&H201, &H202}
-                                            GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view, New Object() {Message.Create(view.Handle, msg, New IntPtr(If(msg = &H201, 1, 0)), at)})
-                                        Next
-                                        Application.DoEvents()
-                                        J02SwJobTests.Keyboard(f, "511~")
+                                        MouseClick(view, view.GetCellDisplayRectangle(5, row, False))
+                                        ' the keys typed where the keyboard is (the form holding the focus)
+                                        Dim keyboard As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.ContainsFocus)
+                                        If keyboard IsNot Nothing Then J02SwJobTests.Keyboard(keyboard, "511~")
                                         typed = sheet(4, row).Text & " " & sheet(5, row).Text
                                         BMenuJob.Press(f, 12)
                                     Else
@@ -169,6 +167,15 @@ Public Class M4SpShosaiOutputSetteiJobTests
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
         Assert.Equal("511 611", typed)
         Assert.Equal("売上高 511 611", shown)
+    End Sub
+
+    ''' <summary>A left click in the middle of the area of the control, through its mouse messages</summary>
+    Friend Shared Sub MouseClick(ByVal target As Control, ByVal area As System.Drawing.Rectangle)
+        Dim at As New IntPtr((area.Y + area.Height \ 2) << 16 Or (area.X + area.Width \ 2))
+        For Each msg As Integer In {&H201, &H202}
+            GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, New Object() {Message.Create(target.Handle, msg, New IntPtr(If(msg = &H201, 1, 0)), at)})
+        Next
+        Application.DoEvents()
     End Sub
 
     Private Shared Sub Restore(ByVal con As SqlConnection, ByVal before As Object())
