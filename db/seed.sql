@@ -1632,7 +1632,7 @@ INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Gyo
 -- frmZaiKsCSVKessanshoMappingInput): the plainest list for industry 10 (一般商工業, the mapping screen's combo), the
 -- balance sheet's categories A.., the income statement's D.., each headed by its InputNumber 0 row (the screen's tree root);
 -- and their standard mapping (M_ZaiEtaxKanjoKamokuMappingGenpon, KamokuTaikeiID -1: every account system, as its DAC reads)
--- for the lines report 8 gives the seeded client: the assets heading and total (element 71), 売掛金 (13), 売上高 (0); the
+-- for the lines report 8 gives the seeded client: the assets heading and total (element 71), 売掛金 (13), 売上高 (41); the
 -- output writes no statement while a line has no e-Tax account (Zai_Err_CSVKessanNotOutputToNoMapping)
 INSERT INTO M_ZaiEtaxKanjoKamoku (JimushoID, Industry, Category, Code, InputNumber, KamokuName, Depth, IsTitle, IsTotal, IsAbstract, RepeatSetKbn, ChukiContentCode, ElementName, IsDisable, SheetKbn, LastUpdateUserID, LastUpdateTime) VALUES 
        (N'0001', N'10', N'A00', N'000', 0, N'貸借対照表', 0, 1, 0, 1, 0, N'', N'貸借対照表', 0, N'BS', N'zai01', N'2026-04-01'),
@@ -1646,7 +1646,7 @@ INSERT INTO M_ZaiEtaxKanjoKamokuMappingGenpon (JimushoID, NaibuID, KamokuTaikeiI
        (N'0001', NULL, -1, N'71', 1, N'10', N'A01', N'010', N'zai01', N'2026-04-01'),
        (N'0001', NULL, -1, N'13', 0, N'10', N'A01', N'030', N'zai01', N'2026-04-01'),
        (N'0001', NULL, -1, N'71', 0, N'10', N'A01', N'900', N'zai01', N'2026-04-01'),
-       (N'0001', NULL, -1, N'0', 0, N'10', N'D01', N'010', N'zai01', N'2026-04-01');
+       (N'0001', NULL, -1, N'41', 0, N'10', N'D01', N'010', N'zai01', N'2026-04-01');
 -- The report names of the office (M_ZaiChohyoName), listed by 13-61 詳細出力設定 (019 frmZaiSpShosaiOutputSetteiInput) with
 -- its 設定 button per report: 1 the statements and 5 the trial balance, laid out above
 INSERT INTO M_ZaiChohyoName (JimushoID, ChohyoNumber, ChohyoName, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'決算書', N'zai01', N'2026-04-01');
