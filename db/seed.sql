@@ -345,6 +345,12 @@ UPDATE M_ZaiOutputStyle SET ShosaiFugoKbn = N'1' WHERE JimushoID = N'0001' AND N
 -- the comparison statements' years at the style screen's first choice ('0' 当期と前期, 058 frmZaiFw2KessanYoshikiSettei);
 -- NULL made 032 ZaiKsCreateChukanHikakuBusinessLogic pair other periods, so 09-32 printed 自 明治-1866年 and no statement page
 UPDATE M_ZaiOutputStyle SET HikakuKessanTaishoNendo = N'0' WHERE JimushoID = N'0001' AND NaibuID = 1;
+-- the rest of the closing statements' style (058 frmZaiFw2KessanYoshikiSettei, 09-31/32's F6 出力様式, refuses a NULL with
+-- 現金・預金にエラーデータがあります。): cash and deposits by account ('2' 科目別), allowances and fixed assets deducted
+-- ('0' 科目別, '1' 一括: 032 ZaiKsCreateChukanKessanBusinessLogic.8.vb ProcSosaiKamokuBetsuKojo, the fixed assets' '0', reads
+-- ten-character element codes, which the seeded accounts don't have), impairment not combined, notes not on a separate
+-- sheet, the title left, the office, client, year and note numbers printed
+UPDATE M_ZaiOutputStyle SET KessanGenkinYokinKbn = N'2', KessanKashidaoreHikiatekinKbn = N'0', KessanKoteiShisanKamokuKbn = N'1', KessanGensonSonshitsuRuikeigakuKbn = 0, KessanKaikeiJimushoHyoshiNameKbn = 1, KessanHyoshiHyodaiPosKbn = N'0', KessanChukiBesshiKbn = 0, KessanKomonsakiNameKbn = 1, KessanJigyoNendoKbn = 1, KessanKaikeiJimushoNameKbn = 1, KessanChukiNumberKbn = 1 WHERE JimushoID = N'0001' AND NaibuID = 1;
 
 -- the client's closing statement (M_ZaiKessansho), as client creation makes it with nothing entered; 006 frmZaiKsInput
 -- writes its output settings into this row at Load;

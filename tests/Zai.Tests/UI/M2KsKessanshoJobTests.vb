@@ -79,6 +79,38 @@ Public Class M2KsKessanshoJobTests
     End Sub
 
     ''' <summary>
+    ''' The output dialog's F6 出力様式 opens the style screen on its page 決算書出力様式設定 with the seeded choices
+    ''' (現金・預金 科目別, 固定資産 一括間接控除法, 減損 しない, 注記 別紙で作成しない), no error; F12 closes it.
+    ''' </summary>
+    <Fact>
+    Public Sub OutputDialogF6ShowsTheStatementStyle()
+        Dim chosen As String = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name = "frmZaiKsInputShiji" Then
+                                        DirectCast(f.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 3
+                                        DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
+                                        Return True
+                                    End If
+                                    If f.Name = "frmZaiKsOutput" Then
+                                        BMenuJob.Press(f, 6)
+                                        f.Close()
+                                        Return True
+                                    End If
+                                    If f.Name = "frmZaiFw2PrintStyleInput" Then
+                                        chosen = String.Join("|", {"optKessanGenkinYokinKbn2", "optKessanKoteiShisanKamokuKbn1", "optKessanGensonSonshitsuRuikeigakuKbn1", "optKessanChukiBesshiKbn1"}.
+                                                             Where(Function(n) DirectCast(f.Controls.Find(n, True).Single(), RadioButton).Checked))
+                                        BMenuJob.Press(f, 12)
+                                        Return True
+                                    End If
+                                    Return False
+                                End Function)
+        job.Run("mnuKsKessanshoInput", Sub(screen) BMenuJob.Press(screen, 9))
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.DoesNotContain(job.Messages, Function(m) m.Contains("エラー"))
+        Assert.Equal("optKessanGenkinYokinKbn2|optKessanKoteiShisanKamokuKbn1|optKessanGensonSonshitsuRuikeigakuKbn1|optKessanChukiBesshiKbn1", chosen)
+    End Sub
+
+    ''' <summary>
     ''' With the client's equity-statement choice 0 (株主資本等変動計算書, as 01-31 saves it), 09-31's tree offers the page
     ''' 株主資本等変動計算書の作成: its grid shows the statement's columns and lines; 1,000,000 typed as 資本金 of 当期首残高 and
     ''' of 当期末残高, F9 (出力指示) with the statement to be output prints it with that amount.
