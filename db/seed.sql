@@ -431,12 +431,13 @@ INSERT INTO M_ZaiShikinGuriName (JimushoID, ShikinGuriCode, GyoshuKbn, ShikinGur
 -- store KbnNameItemID): input kind (KbnNameID 1: codes and names of 003 frmZaiMsShiwakeJishoZaimu2Input.vb:137-144; its
 -- one- and two-character names (054 ZaiFwShohizeiKbnLogic.GetInputKbnName: Name2, Name3) are read by 02-31 and 02-35),
 -- rate-change kind (KbnNameID 2: codes '0'/'1' of 031 ZaiFw2ShohizeiKbnLogic.vb:1247; no name stands in the code, so each
--- shows its code), account-guide display (KbnNameID 4: codes and names of 003 frmZaiMsKanjoKamokuGenponInput.vb:42-58)
+-- shows its code: Name1 in the grids, Name2 on the printed account and sub-account lists, 024 ZaiFw2HojoKamokuDac),
+-- account-guide display (KbnNameID 4: codes and names of 003 frmZaiMsKanjoKamokuGenponInput.vb:42-58)
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, KbnNameItemName3, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'1', N'0', N'税外', N'外', N'税外', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, KbnNameItemName3, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'1', N'1', N'税抜き', N'抜', N'税抜', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, KbnNameItemName3, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'1', N'2', N'税込み', N'込', N'税込', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'2', N'0', N'0', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'2', N'1', N'1', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'2', N'0', N'0', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'2', N'1', N'1', N'1', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'4', N'0', N'主要', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'4', N'1', N'非主要', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'4', N'2', N'常に非表示', N'zai01', N'2026-04-01');

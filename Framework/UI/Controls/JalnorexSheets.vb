@@ -260,6 +260,11 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
         ''' <summary>指定行の前に空行を挿入します</summary>
         Public Sub InsertLine(ByVal row As Integer)
+            ' 一行シートは行ごと挿入します(値を写すと、その一つ一つがシートの ValueChanged になります)
+            If m_Sheet IsNot Nothing Then
+                m_Sheet.InsertRow(row, 1, False)
+                Return
+            End If
             Dim n As Integer = RowCount()
             SetRowCount(n + 1)
             For i As Integer = n - 1 To row Step -1
@@ -272,6 +277,10 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Public Sub DeleteLine(ByVal row As Integer)
             Dim n As Integer = RowCount()
             If row < 0 OrElse row >= n Then Return
+            If m_Sheet IsNot Nothing Then
+                m_Sheet.RemoveRow(row, False)
+                Return
+            End If
             For i As Integer = row To n - 2
                 CopyRowValues(i + 1, i)
             Next

@@ -453,6 +453,7 @@ Namespace GrapeCity.Win.ElTabelle
                     Return
                 End If
             End If
+            StoringEdit = True
             If TypeOf c.Editor Is Editors.NumberEditor Then
                 Dim d As Decimal
                 If s.Trim() = "" Then
@@ -463,6 +464,7 @@ Namespace GrapeCity.Win.ElTabelle
             Else
                 c.Value = s
             End If
+            StoringEdit = False
             OnCellEdited(e.RowIndex, e.ColumnIndex)
         End Sub
 
@@ -515,7 +517,9 @@ Namespace GrapeCity.Win.ElTabelle
                 Dim c As Cell = If(check IsNot Nothing, GetCell(e.RowIndex, e.ColumnIndex), FindCell(e.RowIndex, e.ColumnIndex))
                 If check IsNot Nothing AndAlso IsEditable(e.RowIndex, e.ColumnIndex) Then
                     ' the value the check box's editor gives (True/False unless it names others, 1/0 say)
+                    StoringEdit = True
                     c.Value = If(IsChecked(c), check.FalseValue, check.TrueValue)
+                    StoringEdit = False
                     OnCellEdited(e.RowIndex, e.ColumnIndex)
                     OnCheckChanged(e.RowIndex, e.ColumnIndex)
                 End If
@@ -650,6 +654,11 @@ Namespace GrapeCity.Win.ElTabelle
         Protected Overridable Sub OnGridEnteredCell(ByVal row As Integer, ByVal column As Integer)
         End Sub
         Protected Overridable Sub OnCellEdited(ByVal row As Integer, ByVal column As Integer)
+        End Sub
+        ''' <summary>While the user's edit is stored in its cell (OnCellEdited then tells of it)</summary>
+        Protected StoringEdit As Boolean
+        ''' <summary>A cell's value was changed by a set (by code, or while the user's edit is stored)</summary>
+        Friend Overridable Sub OnValueSet(ByVal cell As Cell)
         End Sub
         Protected Overridable Sub OnEditEnded(ByVal row As Integer, ByVal column As Integer)
         End Sub
@@ -1283,6 +1292,14 @@ Namespace GrapeCity.Win.ElTabelle
                 RaiseEvent CellNotify(Me, New CellNotifyEventArgs(New Position(column, row), CellNotifyEvents.ValueChanged))
             End If
             RaiseEvent ValueChanged(Me, New ValueChangedEventArgs() With {.Position = New Position(column, row)})
+        End Sub
+
+        ''' <summary>A value set by code on one of the sheet's cells raises ValueChanged too, as the control does (the user's
+        ''' edit raises it once stored, in OnCellEdited; a copy of a cell raises none, nor a set while an edit is left: its
+        ''' cell then holds its value from before, which a handler would read and keep over the edit's)</summary>
+        Friend Overrides Sub OnValueSet(ByVal cell As Cell)
+            If StoringEdit OrElse Edited IsNot Nothing OrElse FindCell(cell.GridRow, cell.GridColumn) IsNot cell Then Return
+            RaiseEvent ValueChanged(Me, New ValueChangedEventArgs() With {.Position = New Position(cell.GridColumn, cell.GridRow)})
         End Sub
 
         Protected Overrides Sub OnEditEnded(row As Integer, column As Integer)

@@ -54,10 +54,7 @@ Public Class CMsHojoKamokuInputTests
                                                     listed = sheet(1, 0, 0).Text & " " & sheet(1, 1, 0).Text
                                                 End Sub)
             Finally
-                Exec(con, "DELETE FROM M_ZaiHojoZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", KamokuNaibuID)
-                Exec(con, "DELETE FROM M_ZaiHojoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", KamokuNaibuID)
-                Exec(con, "UPDATE M_ZaiKanjoKamoku SET HojoShiyoKbn = 0, SpaceHojoShiyoKbn = 0, HojoNameTenkiKbn = 0, HojoMeisaiOutputKbn = 0 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", KamokuNaibuID)
-                Exec(con, "DELETE FROM M_ZaiHistoryMaster WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0 AND TimeStampDate >= @p1", KamokuNaibuID, start)
+                PutBack(con, start)
             End Try
         End Using
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
@@ -65,6 +62,79 @@ Public Class CMsHojoKamokuInputTests
         Assert.Equal(New String() {"0  補助ｺｰﾄﾞ指定なし", "1 001 テスト補助"}, stored.ToArray())
         Assert.Equal("001 テスト補助", listed)
         Assert.True(captioned, "the 拡張補助 button shows no caption")
+    End Sub
+
+    ''' <summary>
+    ''' 01-32 then 01-33: 131 given the tax kind 99 (未確定, whose sub-accounts carry their own) by a pick in its 課税種別 guide and
+    ''' saved by 確認; in 01-33 a sub-account typed with the tax kind 10 and printed by F9 (PDF): the list prints on the
+    ''' sub-account's line the tax values its grid shows (課税区分, 税率, 税率変更, 入力, 請求; the grid's "code:" left off).
+    ''' </summary>
+    <Fact>
+    Public Sub SubAccountTaxKindsShownArePrinted()
+        Dim start As Date = Date.Now.AddMinutes(-1)
+        Dim shown As String() = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiMsHojoKamokuOutput" Then Return False
+                                    DirectCast(f.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                    BMenuJob.Press(f, 9)
+                                    Return False
+                                End Function)
+        Dim reports As String() = Nothing
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                job.Run("mnuMsKanjoKamokuInput", Sub(screen)
+                                                     For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(g) TypeOf g Is JalnorexGuideForm2).ToList()
+                                                         f.Close()
+                                                     Next
+                                                     Dim code As Control = screen.Controls.Find("uclAtamaDashiKamokuCode", True).Single()
+                                                     code.Text = "131"
+                                                     PMsPage01JobTests.Validated(code)
+                                                     Dim accounts = DirectCast(screen.Controls.Find("shtKanjoKamoku", True).Single(), Sheet)
+                                                     Dim view As DataGridView = BMenuJob.GridView(accounts)
+                                                     view.Focus()
+                                                     view.CurrentCell = view(8, accounts.ActivePosition.Row)
+                                                     Application.DoEvents()
+                                                     FtScreen.PickFromGuide("99")
+                                                     DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                                     Application.DoEvents()
+                                                 End Sub)
+                reports = Printed.Reports("ZaiMsHojoKamokuOutputEdit", Sub() job.Run("mnuMsHojoKamokuInput", Sub(screen)
+                                                     Dim sheet As JalnorexMultiRowSheetEx = ChooseAccount(screen)
+                                                     DirectCast(screen.Controls.Find("optHojoShiyoKbn1", True).Single(), RadioButton).Checked = True
+                                                     Application.DoEvents()
+                                                     Dim view As DataGridView = sheet.Controls.OfType(Of DataGridView)().Single()
+                                                     For Each typed In {New With {.Column = 0, .Text = "001"}, New With {.Column = 1, .Text = "テスト補助"}, New With {.Column = 4, .Text = "10"}}
+                                                         sheet.ActivePosition = New MPosition(1, typed.Column, 0)
+                                                         sheet.EditState = True
+                                                         ' (a cell that can't be edited, as the tax kinds under an account not of kind 99, takes nothing)
+                                                         If view.EditingControl IsNot Nothing Then view.EditingControl.Text = typed.Text
+                                                         sheet.EditState = False
+                                                         Application.DoEvents()
+                                                     Next
+                                                     shown = Enumerable.Range(4, 5).Select(Function(c) sheet(1, c, 0).Text).ToArray()
+                                                     BMenuJob.Press(screen, 9)
+                                                 End Sub))
+            Finally
+                PutBack(con, start)
+            End Try
+        End Using
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("10", shown(0))
+        Dim lines As String() = Assert.Single(reports).Split(ControlChars.Lf).Select(Function(l) l.TrimEnd(ControlChars.Cr)).ToArray()
+        ' The sub-account's line: the text boxes printed at the height of its code, after code, names and reading.
+        Dim at As String = lines.First(Function(l) l.EndsWith("] TextBox HojoCode: 001"))
+        Dim onLine = lines.Where(Function(l) l.StartsWith(at.Substring(0, at.IndexOf(" x="))) AndAlso l.Contains("] TextBox ")).
+                            Select(Function(l) l.Substring(l.IndexOf(": ", l.IndexOf("] TextBox ")) + 2)).Skip(4)
+        Assert.Equal(shown.Select(Function(t) t.Substring(t.IndexOf(":") + 1).Trim()), onLine)
+    End Sub
+
+    ''' <summary>Puts back account 131 (its tax kinds and sub-account settings as seeded), its sub-accounts and the history rows written since start.</summary>
+    Private Shared Sub PutBack(ByVal con As SqlConnection, ByVal start As Date)
+        Exec(con, "DELETE FROM M_ZaiHojoZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", KamokuNaibuID)
+        Exec(con, "DELETE FROM M_ZaiHojoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", KamokuNaibuID)
+        Exec(con, "UPDATE M_ZaiKanjoKamoku SET HojoShiyoKbn = 0, SpaceHojoShiyoKbn = 0, HojoNameTenkiKbn = 0, HojoMeisaiOutputKbn = 0, KazeiKbn = 0, ZeirituKbn = '0', ZeiritsuHenkoKbn = '0', InputKbn = '0', SeikyuKbn = '2', TokureiName = '' WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", KamokuNaibuID)
+        Exec(con, "DELETE FROM M_ZaiHistoryMaster WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0 AND TimeStampDate >= @p1", KamokuNaibuID, start)
     End Sub
 
     ''' <summary>Whether the button's face, inside its border, holds the drawn caption's pixels.</summary>
