@@ -80,6 +80,16 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             If e.Button = MouseButtons.Left AndAlso Not Me.Focused AndAlso Me.CanFocus Then Me.Focus()
             MyBase.OnMouseDown(e)
         End Sub
+
+        ''' <summary>
+        ''' The focus shows on the focused button, as on Windows once the keys are used: Mono shows it only after a Tab, so
+        ''' the option the Enter key moves to (01-34's cursor-move option after the account code) looked unfocused
+        ''' </summary>
+        Protected Overrides ReadOnly Property ShowFocusCues As Boolean
+            Get
+                Return True
+            End Get
+        End Property
     End Class
 
 End Namespace

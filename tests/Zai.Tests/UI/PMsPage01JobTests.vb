@@ -217,6 +217,56 @@ Public Class PMsPage01JobTests
         Assert.True(closed)
     End Sub
 
+    ''' <summary>
+    ''' 01-34 by the keys: the account code typed and Enter stops at the cursor-move option (the screen's own next stop),
+    ''' which shows that it has the focus; Enter takes the focus into the list, where the summary is typed (Enter); 次へ
+    ''' stores it.
+    ''' </summary>
+    <Fact>
+    Public Sub SummaryTypedByKeysAfterTheCodeIsSaved()
+        Dim stored As Object = Nothing, stopAt As String = Nothing, focusShown As Boolean
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            job.Run("mnuMsTekiyoInput", Sub(screen)
+                                            Dim wndProc As MethodInfo = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                            Dim drawn As Func(Of Control, String) = Function(c)
+                                                                                        Using bmp As New System.Drawing.Bitmap(c.Width, c.Height)
+                                                                                            c.DrawToBitmap(bmp, New System.Drawing.Rectangle(0, 0, c.Width, c.Height))
+                                                                                            Return String.Concat(Enumerable.Range(0, c.Width * c.Height).Select(Function(i) bmp.GetPixel(i Mod c.Width, i \ c.Width).ToArgb().ToString("x")))
+                                                                                        End Using
+                                                                                    End Function
+                                            Dim shown As String = Nothing
+                                            BMenuJob.Type(screen.Controls.Find("txtKamokuCode", True).First(), "511")
+                                            For Each ch As Char In "~~URIAGE1~"
+                                                Dim focused As Control = Descendants(screen).Last(Function(c) c.Focused)
+                                                If shown IsNot Nothing Then focusShown = shown <> drawn(screen.Controls.Find(stopAt, True).Single()) : shown = Nothing
+                                                If stopAt Is Nothing AndAlso Not focused.Name.StartsWith("txt") Then stopAt = focused.Name : shown = drawn(focused)
+                                                Dim down As Message = Message.Create(focused.Handle, &H100, New IntPtr(If(ch = "~"c, Keys.Enter, CType(AscW(ch), Keys))), IntPtr.Zero)
+                                                If focused.PreProcessControlMessage(down) <> PreProcessControlState.MessageProcessed Then
+                                                    wndProc.Invoke(focused, New Object() {down})
+                                                    ' the character goes where the key down left the focus (the cell's editor, once the key starts the edit)
+                                                    focused = Descendants(screen).Last(Function(c) c.Focused)
+                                                    wndProc.Invoke(focused, New Object() {Message.Create(focused.Handle, &H102, New IntPtr(If(ch = "~"c, 13, AscW(ch))), IntPtr.Zero)})
+                                                End If
+                                                Application.DoEvents()
+                                            Next
+                                            DirectCast(screen.Controls.Find("btnBaseMoveNext", True).Single(), Button).PerformClick()
+                                            Application.DoEvents()
+                                        End Sub)
+            stored = Scalar("SELECT Tekiyo FROM M_ZaiTekiyoRenso WHERE JimushoID = '0001' AND NaibuID = 1 AND Tekiyo = 'URIAGE1'")
+        Finally
+            Exec("DELETE FROM M_ZaiTekiyoRenso WHERE JimushoID = '0001' AND NaibuID = 1 AND Tekiyo = 'URIAGE1'")
+        End Try
+        Assert.Empty(job.Errors)
+        Assert.Equal("optCursorIdoSettei0", stopAt)
+        Assert.True(focusShown, "the focused option looks as when it has no focus")
+        Assert.Equal("URIAGE1", stored)
+    End Sub
+
+    Private Shared Function Descendants(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
+    End Function
+
     ''' <summary>01-38: the budget lists the P/L accounts; a month's amount typed for 売上高 is stored when the screen closes.</summary>
     <Fact>
     Public Sub BudgetAmountIsSavedForTheListedAccount()
