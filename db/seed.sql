@@ -351,6 +351,14 @@ UPDATE M_ZaiOutputStyle SET HikakuKessanTaishoNendo = N'0' WHERE JimushoID = N'0
 -- ten-character element codes, which the seeded accounts don't have), impairment not combined, notes not on a separate
 -- sheet, the title left, the office, client, year and note numbers printed
 UPDATE M_ZaiOutputStyle SET KessanGenkinYokinKbn = N'2', KessanKashidaoreHikiatekinKbn = N'0', KessanKoteiShisanKamokuKbn = N'1', KessanGensonSonshitsuRuikeigakuKbn = 0, KessanKaikeiJimushoHyoshiNameKbn = 1, KessanHyoshiHyodaiPosKbn = N'0', KessanChukiBesshiKbn = 0, KessanKomonsakiNameKbn = 1, KessanJigyoNendoKbn = 1, KessanKaikeiJimushoNameKbn = 1, KessanChukiNumberKbn = 1 WHERE JimushoID = N'0001' AND NaibuID = 1;
+-- the budget control table's closing entries and unit (058 frmZaiFw2YosanKanriYoshikiSettei, 07-31's F6 出力様式, refuses a NULL
+-- with 決算仕訳区分にエラーデータがあります。): closing entries not included (False, its first choice, as 047
+-- ZaiKaYosanKanriOutputCreateLogic read NULL) and thousand yen ('1': the page checks no unit, and 047 printed NULL as 千円,
+-- ZaiKaYosanKanriOutputCreateLogic.vb and .2.vb's Else branches)
+UPDATE M_ZaiOutputStyle SET YosanKanriHyoKessanShiwakeKbn = 0, YosanKanriHyoTanniKbn = N'1' WHERE JimushoID = N'0001' AND NaibuID = 1;
+-- the BS/PL composition chart's unit at its style page's default ('0' 円, 058 frmZaiFw2BsPlKoseiSettei, 06-41's F6 出力様式,
+-- refused NULL with 予約印刷時の金額単位にエラーデータがあります。; no output reads the unit)
+UPDATE M_ZaiOutputStyle SET BSPLKoseiTanniKbn = N'0' WHERE JimushoID = N'0001' AND NaibuID = 1;
 
 -- the client's closing statement (M_ZaiKessansho), as client creation makes it with nothing entered; 006 frmZaiKsInput
 -- writes its output settings into this row at Load;

@@ -133,8 +133,6 @@ Public Class U1GuideAndSettingPageTests
 
     ''' <summary>Pages that don't show yet ("page: reason"). This list only shrinks.</summary>
     Private Shared ReadOnly KnownPageGaps As String() = {
-        "frmZaiFw2YosanKanriYoshikiSettei: 用紙の種類にエラーデータがあります: the seeded M_ZaiOutputStyle row leaves the style columns NULL and no code shows a new client's values",
-        "frmZaiFw2BsPlKoseiSettei: 予約印刷時の金額単位にエラーデータがあります: the seeded M_ZaiOutputStyle row leaves the style columns NULL and no code shows a new client's values"
     }
 
     <Fact>
