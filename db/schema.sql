@@ -5359,16 +5359,17 @@ SELECT D.*,
        RZ.Zeiritsu AS KariZeiritsu, RZ.ZeiritsuName AS KariZeiritsuName, SZ.Zeiritsu AS KashiZeiritsu, SZ.ZeiritsuName AS KashiZeiritsuName
   FROM (SELECT JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, NaibuTorihikiKbn, InputSortNumber, DenpyoNumber, DenpyoDate,
                KariKamokuNaibuID, KariHojoNaibuID, KariBumonNaibuID, KariKingaku, KariHasseigaku,
-               CASE WHEN IsZeigakuDenpyoOmit = 1 AND (KariInputKbn = '1' OR KashiInputKbn = '1') AND ISNULL(KariInputKbn, '') <> '2' AND ISNULL(KashiInputKbn, '') <> '2' THEN 0 ELSE KariKariUkeShohizei END AS KariKariUkeShohizei,
-               CASE WHEN IsZeigakuDenpyoOmit = 1 AND (KariInputKbn = '1' OR KashiInputKbn = '1') AND ISNULL(KariInputKbn, '') <> '2' AND ISNULL(KashiInputKbn, '') <> '2' THEN 0 ELSE KariKariBaraiShohizei END AS KariKariBaraiShohizei,
+               CASE WHEN TaxApart = 1 THEN 0 ELSE KariKariUkeShohizei END AS KariKariUkeShohizei,
+               CASE WHEN TaxApart = 1 THEN 0 ELSE KariKariBaraiShohizei END AS KariKariBaraiShohizei,
                KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn,
                KashiKamokuNaibuID, KashiHojoNaibuID, KashiBumonNaibuID, KashiKingaku, KashiHasseigaku,
-               CASE WHEN IsZeigakuDenpyoOmit = 1 AND (KariInputKbn = '1' OR KashiInputKbn = '1') AND ISNULL(KariInputKbn, '') <> '2' AND ISNULL(KashiInputKbn, '') <> '2' THEN 0 ELSE KashiKariUkeShohizei END AS KashiKariUkeShohizei,
-               CASE WHEN IsZeigakuDenpyoOmit = 1 AND (KariInputKbn = '1' OR KashiInputKbn = '1') AND ISNULL(KariInputKbn, '') <> '2' AND ISNULL(KashiInputKbn, '') <> '2' THEN 0 ELSE KashiKariBaraiShohizei END AS KashiKariBaraiShohizei,
+               CASE WHEN TaxApart = 1 THEN 0 ELSE KashiKariUkeShohizei END AS KashiKariUkeShohizei,
+               CASE WHEN TaxApart = 1 THEN 0 ELSE KashiKariBaraiShohizei END AS KashiKariBaraiShohizei,
                KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, KakuninMarkNaibuID, InputStyleKbn, ModeKbn,
                KariShohizeiSeikyuKbn, KashiShohizeiSeikyuKbn, RowVersion, LastUpdateUserID, LastUpdateTime, TokureiName, IsZeigakuOverWrite,
                IsZeigakuDenpyoOmit, CAST(0 AS bit) AS IsZeinukiSeparation
-          FROM M_ZaiShiwakeDenpyo
+          FROM (SELECT M.*, CASE WHEN IsZeigakuDenpyoOmit = 1 AND (KariInputKbn = '1' OR KashiInputKbn = '1') AND ISNULL(KariInputKbn, '') <> '2' AND ISNULL(KashiInputKbn, '') <> '2' THEN 1 ELSE 0 END AS TaxApart
+                  FROM M_ZaiShiwakeDenpyo AS M) AS M
         UNION ALL
         SELECT JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, NaibuTorihikiKbn, InputSortNumber, DenpyoNumber, DenpyoDate,
                CASE WHEN TaxOnKari = 1 THEN TaxKamokuNaibuID ELSE KariKamokuNaibuID END, CASE WHEN TaxOnKari = 1 THEN 0 ELSE KariHojoNaibuID END,
