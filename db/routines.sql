@@ -3280,7 +3280,8 @@ GO
 -- .ShiwakeWriteKariDBToHonDB), is the calling user @UpdateUserID) left in the entry table (T_ZaiShiwakeDenpyoTemp, by
 -- LastUpdateUserID) to the journal
 -- (M_ZaiShiwakeDenpyo): a voucher with a SerialNumber replaces that journal row, a new one gets the client's next serial
--- numbers in entry order; the entry rows and their notes and history (T_ZaiFusenTemp, T_ZaiHistoryTemp) are removed. The
+-- numbers in entry order; the entry's history rows (T_ZaiHistoryTemp) go to the voucher's history (M_ZaiHistory, Renban after
+-- its last one), which 13-34's erase numbers on from; the entry rows and their notes and history are removed. The
 -- result (the table SerialNumberData) lists the JimushoID, NaibuID and SerialNumber of every voucher written (083
 -- frmZaiSwShiwakeInputBase.8.vb reads the three). The client's last processed month (M_ZaiBasicInfo.SaishuShoriTsukiToki,
 -- SaishuShoriTsukiYokuki, which the menu, the month dialogs and 02-38's upper bound read) becomes the month of its latest
@@ -3309,6 +3310,14 @@ SELECT T.JimushoID, T.NaibuID, R.SerialNumber, T.DeleteKbn, T.KessanKbn, T.Naibu
   FROM T_ZaiShiwakeDenpyoTemp AS T
   JOIN #Restore AS R ON R.DenpyoKanriNumber = T.DenpyoKanriNumber
  WHERE T.JimushoID = @JimushoID AND T.NaibuID = @NaibuID;
+INSERT INTO M_ZaiHistory (JimushoID, NaibuID, SerialNumber, Renban, ActionKbn, UserID, TimeStampDate, ActionKinoKbn, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariBumonNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, KashiKamokuNaibuID, KashiHojoNaibuID, KashiBumonNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, TokureiName, IsZeigakuOverWrite, IsZeigakuDenpyoOmit, LastUpdateUserID, LastUpdateTime)
+SELECT H.JimushoID, H.NaibuID, R.SerialNumber,
+       (SELECT ISNULL(MAX(M.Renban), 0) FROM M_ZaiHistory AS M WHERE M.JimushoID = @JimushoID AND M.NaibuID = @NaibuID AND M.SerialNumber = R.SerialNumber)
+       + ROW_NUMBER() OVER (PARTITION BY R.SerialNumber ORDER BY H.RirekiKanriNumber),
+       H.ActionKbn, H.UserID, H.TimeStampDate, H.ActionKinoKbn, H.DeleteKbn, H.KessanKbn, H.DenpyoNumber, H.DenpyoDate, H.KariKamokuNaibuID, H.KariHojoNaibuID, H.KariBumonNaibuID, H.KariKingaku, H.KariHasseigaku, H.KariKariUkeShohizei, H.KariKariBaraiShohizei, H.KariInputKbn, H.KariZeiritsuKbn, H.KariKazeiKbn, H.KariSeikyuKbn, H.KashiKamokuNaibuID, H.KashiHojoNaibuID, H.KashiBumonNaibuID, H.KashiKingaku, H.KashiHasseigaku, H.KashiKariUkeShohizei, H.KashiKariBaraiShohizei, H.KashiInputKbn, H.KashiZeiritsuKbn, H.KashiKazeiKbn, H.KashiSeikyuKbn, H.Kingaku, H.Tekiyo, H.TokureiName, H.IsZeigakuOverWrite, H.IsZeigakuDenpyoOmit, @UpdateUserID, GETDATE()
+  FROM T_ZaiHistoryTemp AS H
+  JOIN #Restore AS R ON R.DenpyoKanriNumber = H.DenpyoKanriNumber
+ WHERE H.JimushoID = @JimushoID AND H.NaibuID = @NaibuID;
 DELETE FROM T_ZaiFusenTemp WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND DenpyoKanriNumber IN (SELECT R.DenpyoKanriNumber FROM #Restore AS R);
 DELETE FROM T_ZaiHistoryTemp WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND DenpyoKanriNumber IN (SELECT R.DenpyoKanriNumber FROM #Restore AS R);
 DELETE FROM T_ZaiShiwakeDenpyoTemp WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND DenpyoKanriNumber IN (SELECT R.DenpyoKanriNumber FROM #Restore AS R);

@@ -365,7 +365,7 @@ Public Class J02SwJobTests
     End Function
 
     ''' <summary>A left click on a month of the month selector, with the pointer over it (the selector reads the pointer).</summary>
-    Private Shared Sub ClickMonth(month As Control)
+    Friend Shared Sub ClickMonth(month As Control)
         Cursor.Position = month.PointToScreen(New System.Drawing.Point(month.Width \ 2, month.Height \ 2))
         Dim e As New MouseEventArgs(MouseButtons.Left, 1, month.Width \ 2, month.Height \ 2, 0)
         For Each handler As String In {"OnMouseDown", "OnMouseUp"}

@@ -48,6 +48,51 @@ Public Class M4SpShiwakeEraseJobTests
         Assert.Equal(New Integer() {LiveSerial}, left.ToArray())
     End Sub
 
+    ''' <summary>
+    ''' With "journal vouchers" and month 4 chosen, F10 answered Yes to the start and No to the warning that erased vouchers
+    ''' can't be brought back erases the month's vouchers: one typed in 02-31 first (No. 79, 4/20, 131 to 511, 500).
+    ''' </summary>
+    <Fact>
+    Public Sub F10ErasesTheChosenMonthsVouchers()
+        Dim job As BMenuJob = Nothing
+        job = New BMenuJob(Function(f) Not TypeOf f Is Jalnorex.Ixvorio.Framework.UI.FormBase AndAlso job.Messages.Last().Contains("元に戻せません") AndAlso BMenuJob.No(f))
+        Dim typed As Object = Nothing, left As Object
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                job.Run("mnuSwShiwakeInput", Sub(input)
+                                                 Dim selector = input.Controls.Find("GetsujiSelector1", True).Single()
+                                                 If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then
+                                                     J02SwJobTests.ClickMonth(input.Controls.Find("Button1", True).Single())
+                                                 End If
+                                                 J02SwJobTests.Keyboard(input, "79~4~20~131~511~500~")
+                                                 BMenuJob.Press(input, 10)
+                                                 BMenuJob.Press(input, 12)
+                                                 typed = Count(con)
+                                                 Dim screen As Form = job.Open("mnuSpShiwakeErase")
+                                                 DirectCast(screen.Controls.Find("optEraseObject0", True).Single(), RadioButton).PerformClick()
+                                                 DirectCast(screen.Controls.Find("optAllDelete1", True).Single(), RadioButton).PerformClick()
+                                                 BMenuJob.Type(screen.Controls.Find("uclMonth", True).Single().Controls.Find("txtTsukiAppoint", True).Single(), "4")
+                                                 BMenuJob.Press(screen, 10)
+                                             End Sub)
+                left = Count(con)
+            Finally
+                Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = @p0 AND NaibuID = @p1 AND DenpyoNumber = 79 AND Kingaku = 500", "0001", 1)
+                Exec(con, "DELETE FROM M_ZaiHistory WHERE JimushoID = @p0 AND NaibuID = @p1 AND DenpyoNumber = 79 AND Kingaku = 500", "0001", 1)
+                Exec(con, "DELETE FROM T_FwkExclusion WHERE JimushoID = @p0 AND NaibuID = @p1 AND DetailesFuncID = 'ZaiF'", "0001", 1)
+            End Try
+        End Using
+        Assert.Empty(job.Errors)
+        Assert.Equal(1, CInt(typed))
+        Assert.True(CInt(left) = 0, String.Join(" | ", job.Messages))
+    End Sub
+
+    Private Shared Function Count(ByVal con As SqlConnection) As Object
+        Using cmd As New SqlCommand("SELECT COUNT(*) FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND DenpyoNumber = 79 AND Kingaku = 500", con)
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
     Private Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)
         Using cmd As New SqlCommand(sql, con)
             For i As Integer = 0 To values.Length - 1
