@@ -739,6 +739,7 @@ Partial Public Class ZaiChohyoOrderData
             MyBase.Columns.Add(Me.columnLastUpdateUserID)
             Me.columnLastUpdateTime = New Global.System.Data.DataColumn("LastUpdateTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLastUpdateTime)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnJimushoID, Me.columnNaibuID, Me.columnChohyoNumber, Me.columnHyoKbn, Me.columnRenban}, true))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

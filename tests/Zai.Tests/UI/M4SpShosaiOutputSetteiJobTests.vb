@@ -169,6 +169,77 @@ Public Class M4SpShosaiOutputSetteiJobTests
         Assert.Equal("売上高 511 611", shown)
     End Sub
 
+    ''' <summary>
+    ''' 13-61, 決算書's 設定, tab 3.損益計算書: the 詳細 button of the line of 741 opens the line's details; 下線 太線 chosen, 確認へ
+    ''' (F10) and 確認 store it without an error: the report's lines then hold a line underlined 太線 ('2') more. The
+    ''' stored underlines are put back at the end.
+    ''' </summary>
+    <Fact>
+    Public Sub ALinesUnderlineChosenInItsDetailsIsStored()
+        Dim shown As Boolean
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name = "frmZaiSpShosaiSettei" Then
+                                        shown = True
+                                        DirectCast(f.Controls.Find("optKasenKbn2", True).Single(), RadioButton).PerformClick()
+                                        BMenuJob.Press(f, 10)
+                                        DirectCast(f.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                        Return True
+                                    End If
+                                    If f.Name <> "frmZaiSpChohyobetsuSettei" Then Return False
+                                    f.Controls.Find("mstHyoKbnName", True).Single().Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.OfType(Of Button)()).Single(Function(b) b.Text = "3.損益計算書").PerformClick()
+                                    Application.DoEvents()
+                                    Dim sheet As JalnorexSheetEx = DirectCast(f.Controls.Find("shtChohyoInyoKamoku2", True).Single(), JalnorexSheetEx)
+                                    BMenuJob.Click(sheet, 3, Enumerable.Range(0, sheet.MaxRows).First(Function(r) sheet(4, r).Text = "741"))
+                                    Application.DoEvents()
+                                    f.Close()
+                                    Return True
+                                End Function)
+        Dim underlined As Integer = 0
+        Dim before As New List(Of Object())(), after As New List(Of Object)()
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Using cmd As New SqlCommand("SELECT Renban, KasenKbn FROM M_ZaiChohyoOrder WHERE JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 1 AND HyoKbn = 3", con)
+                Using reader As SqlDataReader = cmd.ExecuteReader()
+                    While reader.Read()
+                        before.Add({reader(0), reader(1)})
+                    End While
+                End Using
+            End Using
+            Try
+                job.Run("mnuSpShosaiOutputSetteiInput", Sub(screen)
+                                                           Dim list As Control = screen.Controls.Find("shtChohyoBetuSetteiInfo", True).Single()
+                                                           BMenuJob.Click(list, 2, 0)
+                                                           BMenuJob.Click(list, 2, 0)
+                                                       End Sub)
+                Using cmd As New SqlCommand("SELECT Renban, KasenKbn FROM M_ZaiChohyoOrder WHERE JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 1 AND HyoKbn = 3", con)
+                    Using reader As SqlDataReader = cmd.ExecuteReader()
+                        While reader.Read()
+                            If reader(1).ToString() = "2" Then underlined += 1
+                            after.Add(reader(0))
+                        End While
+                    End Using
+                End Using
+            Finally
+                For Each line As Object() In before
+                    Using cmd As New SqlCommand("UPDATE M_ZaiChohyoOrder SET KasenKbn = @p1 WHERE JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 1 AND HyoKbn = 3 AND Renban = @p0", con)
+                        cmd.Parameters.AddWithValue("@p0", line(0))
+                        cmd.Parameters.AddWithValue("@p1", line(1))
+                        cmd.ExecuteNonQuery()
+                    End Using
+                Next
+                For Each added As Object In after.Where(Function(r) Not before.Any(Function(line) Object.Equals(line(0), r)))
+                    Using cmd As New SqlCommand("DELETE FROM M_ZaiChohyoOrder WHERE JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 1 AND HyoKbn = 3 AND Renban = @p0", con)
+                        cmd.Parameters.AddWithValue("@p0", added)
+                        cmd.ExecuteNonQuery()
+                    End Using
+                Next
+            End Try
+        End Using
+        Assert.True(job.Errors.Count = 0 AndAlso Not job.Messages.Any(Function(m) m.Contains("エラー")), String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+        Assert.True(shown, "the line's details did not open")
+        Assert.Equal(before.Where(Function(line) line(1).ToString() = "2").Count() + 1, underlined)
+    End Sub
+
     ''' <summary>A left click in the middle of the area of the control, through its mouse messages</summary>
     Friend Shared Sub MouseClick(ByVal target As Control, ByVal area As System.Drawing.Rectangle)
         Dim at As New IntPtr((area.Y + area.Height \ 2) << 16 Or (area.X + area.Width \ 2))
