@@ -9,7 +9,7 @@ Imports Jalnorex.Ixvorio.Zai.Sw.DataAccess
 ''' <summary>
 ''' The journal jobs of page 02 (仕訳入力・月次処理), each pressed on its own menu button: the journal entry (31) of a typed
 ''' voucher, the verify (34) of a month's voucher, the daily totals (37) recounted for a typed day, the distributed-input reflection (39) posting the chosen
-''' user's pending vouchers, and the machine setting (41), whose screen no part holds.
+''' user's pending vouchers, and the machine setting (41), which opens the common module's screen (its stand-in).
 ''' </summary>
 <Collection("Database")>
 Public Class J02SwJobTests
@@ -501,14 +501,21 @@ Public Class J02SwJobTests
         Assert.Equal("11,000", tax)
     End Sub
 
-    ''' <summary>02-41: the machine setting's screen stands in no part; the press gives the program's own answer, no error.</summary>
+    ''' <summary>02-41: the machine setting (the common module's frmCmmMachineSetting) opens as its stand-in, which says what it stands in for and that the menu handed it nothing, and closes on 閉じる.</summary>
     <Fact>
-    Public Sub MachineSettingSaysItsScreenIsAbsent()
+    Public Sub MachineSettingOpensItsStandInScreen()
         Dim job As New BMenuJob(Function(f) False)
+        Dim shown As String = Nothing
+        Dim closed As Boolean
         job.Run("mnuCmmMachineSetting", Sub(screen)
+                                            shown = screen.Name & " | " & screen.Controls.Find("lblStandsFor", True).Single().Text & " | " & screen.Controls.Find("lblHanded", True).Single().Text
+                                            DirectCast(screen.Controls.Find("btnClose", True).Single(), Button).PerformClick()
+                                            Application.DoEvents()
+                                            closed = screen.IsDisposed
                                         End Sub)
-        Assert.DoesNotContain(job.Errors, Function(e) e.Contains("Exception"))
-        Assert.Contains(job.Messages, Function(m) m.Contains("画面 frmCmmMachineSetting を開けません。"))
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("frmCmmMachineSetting | 共通モジュールの画面 frmCmmMachineSetting（端末環境設定）の代役です。 | メニューから受け取った値：なし", shown)
+        Assert.True(closed)
     End Sub
 
     Private Shared Function Context(ByVal userID As String) As UserContextData
