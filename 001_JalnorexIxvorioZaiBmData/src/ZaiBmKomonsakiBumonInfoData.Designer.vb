@@ -419,6 +419,8 @@ Partial Public Class ZaiBmKomonsakiBumonInfoData
         
         Private columnLastUpdateTime As Global.System.Data.DataColumn
         
+        Private columnProjectHaifuKijunCode As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -1173,6 +1175,7 @@ Partial Public Class ZaiBmKomonsakiBumonInfoData
             Me.columnRowVersion = MyBase.Columns("RowVersion")
             Me.columnLastUpdateUserID = MyBase.Columns("LastUpdateUserID")
             Me.columnLastUpdateTime = MyBase.Columns("LastUpdateTime")
+            Me.columnProjectHaifuKijunCode = MyBase.Columns("ProjectHaifuKijunCode")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1324,6 +1327,8 @@ Partial Public Class ZaiBmKomonsakiBumonInfoData
             MyBase.Columns.Add(Me.columnLastUpdateUserID)
             Me.columnLastUpdateTime = New Global.System.Data.DataColumn("LastUpdateTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLastUpdateTime)
+            Me.columnProjectHaifuKijunCode = New Global.System.Data.DataColumn("ProjectHaifuKijunCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProjectHaifuKijunCode)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -52,4 +52,34 @@ Public Class BBmRengetsuYosanKanriJobTests
         Assert.Contains(amount, text)
     End Sub
 
+    ''' <summary>
+    ''' 05-54 配賦額計算書 (mnuBmHaifugakuOutput): with a common-cost department (S1) that allocates to a department (A1),
+    ''' April typed, PDF chosen, F9 reads the common-cost department and the departments it allocates to into the report's
+    ''' department list (the two data sets of the same department table) and goes on to its figures: with no balance of
+    ''' the common-cost department it says in words that there is nothing to print, no exception.
+    ''' </summary>
+    <Fact>
+    Public Sub AllocationStatementReadsTheCommonCostDepartments()
+        Dim job As New BMenuJob(Function(f) False)
+        ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}},
+            Sub()
+                Try
+                    Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 99611, 'S1', N'共通部門', '', '1', '0', '0', '0', 1)")
+                    Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 99612, 'A1', N'営業部門', '', '0', '0', '0', '0', 2)")
+                    Db.Exec("INSERT INTO M_ZaiBumonHaifuShukei (JimushoID, NaibuID, BumonNaibuID, HaihusakiBumonNaibuID, BumonCode, KyotsuhiBumon) VALUES ('0001', 1, 99611, 99612, 'S1', '1')")
+                    job.Run("mnuBmHaifugakuOutput", Sub(screen)
+                                                        DirectCast(screen.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                                        DirectCast(screen.Controls.Find("uclToOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                                        DirectCast(screen.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                                        BMenuJob.Press(screen, 9)
+                                                    End Sub)
+                Finally
+                    Db.Exec("DELETE FROM M_ZaiBumonHaifuShukei WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = 99611")
+                    Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID IN (99611, 99612)")
+                End Try
+            End Sub)
+        Assert.Empty(job.Errors)
+        Assert.Equal("OK 出力するデータがありません。", String.Join(" | ", job.Messages))
+    End Sub
+
 End Class
