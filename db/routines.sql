@@ -3550,7 +3550,8 @@ GO
 -- UP_ZaiFw2DenpyoSearch: the voucher search, in the columns of C_ZaiShiwakeSearchKekkaInfo (the voucher's columns, and the
 -- codes and names of the accounts, sub-accounts, departments, tax categories (whether taxable, whether billing), input kinds
 -- (M_ZaiKbnNameInfo 1) and rates of both sides, and the voucher's
--- year and month KiKbn/Tsukisu in the current year's months, 13 for a settlement voucher, as 031 ZaiFw2DenpyoSearchLogic
+-- year and month KiKbn/Tsukisu in the current year's months, 13 for a settlement voucher, and each side's two lines of tax words
+-- (input kind and tax category; rate, as SetJoGedanShohizeiKbn words them by name), as 031 ZaiFw2DenpyoSearchLogic
 -- sets them for its other searches; 084 ZaiSwCheckListOutputCreateLogic reads them). Conditions, each left
 -- out when not given (0, -1, '' or NULL): the dates @DenpyoDateYear/Month/DayFrom-To (month 13, the settlement month, on the
 -- dates of month 12); the debit and the credit account (and sub-account) code ranges, joined by @KariRonriKbn ('0' or, '1'
@@ -3612,6 +3613,10 @@ SELECT D.JimushoID, D.NaibuID, D.SerialNumber, D.DeleteKbn, D.KessanKbn, D.Naibu
        KashiN.KbnNameItemName1 AS KashiInputKbnName1, KashiN.KbnNameItemName2 AS KashiInputKbnName2, KashiN.KbnNameItemName3 AS KashiInputKbnName3,
        KashiZ.Zeiritsu AS KashiZeiritsu,
        KashiZ.ZeiritsuName AS KashiZeiritsuName,
+       CASE WHEN ISNULL(KariC.HyojiName2, '') IN ('', N'不', N'輸', N'ヒ', N'非') THEN ISNULL(KariC.HyojiName2, '') ELSE ISNULL(KariN.KbnNameItemName2, '') + ' ' + KariC.HyojiName2 END AS KariJodanInputKazeiKbnName,
+       CASE WHEN KariZ.Zeiritsu <> 0 OR D.KariZeiritsuKbn = '9' THEN REPLACE(REPLACE(KariZ.ZeiritsuName, '0%', '%'), '.0%', '%') ELSE '' END AS KariGedanZeiritsuKbnName,
+       CASE WHEN ISNULL(KashiC.HyojiName2, '') IN ('', N'不', N'輸', N'ヒ', N'非') THEN ISNULL(KashiC.HyojiName2, '') ELSE ISNULL(KashiN.KbnNameItemName2, '') + ' ' + KashiC.HyojiName2 END AS KashiJodanInputKazeiKbnName,
+       CASE WHEN KashiZ.Zeiritsu <> 0 OR D.KashiZeiritsuKbn = '9' THEN REPLACE(REPLACE(KashiZ.ZeiritsuName, '0%', '%'), '.0%', '%') ELSE '' END AS KashiGedanZeiritsuKbnName,
        T.KiKbn AS KiKbn,
        T.Tsukisu AS Tsukisu
   FROM M_ZaiShiwakeDenpyo AS D

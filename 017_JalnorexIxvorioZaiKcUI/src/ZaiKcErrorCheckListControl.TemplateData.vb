@@ -8,8 +8,8 @@ Imports GrapeCity.Win.ElTabelle.Editors
 Partial Public Class ZaiKcErrorCheckListControl
 
     ''' <summary>一覧の列見出し(SetTemplate が結ぶ項目の上段/下段)</summary>
-    Friend Shared ReadOnly Captions() As String = {"伝票番号", "月", "日", "借方科目/補助", "借方部門/補助名", "借方課税区分/税率",
-                                                   "貸方科目/補助", "貸方部門/補助名", "貸方課税区分/税率", "金額", "摘要"}
+    Friend Shared ReadOnly Captions() As String = {"伝票番号", "月", "日", "借方科目/補助", "科目名/補助名", "借方課税区分/税率",
+                                                   "貸方科目/補助", "科目名/補助名", "貸方課税区分/税率", "金額", "摘要"}
 
     ''' <summary>列幅(一覧の幅975に収まり、見出しも同じ)</summary>
     Private Shared ReadOnly Widths() As Integer = {70, 30, 30, 90, 120, 100, 90, 120, 100, 100, 110}

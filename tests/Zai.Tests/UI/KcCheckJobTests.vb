@@ -48,6 +48,7 @@ Public Class KcCheckJobTests
     ''' the screen clears it), its 実行 clicked in the pattern grid (the cell then shows a tick), 当期 4/1 to 4/30 typed (the end day 30 typed again after a click
     ''' before its digits, which its two-digit box refuses) and F10 開始: the error list shows the
     ''' April sale of 110,000 under the pattern (voucher number and amount, with its separator), not the 50,000 one, and counts one voucher; its
+    ''' credit side's tax words (抜 課税売上 over 10%) under its 課税区分/税率 heading and the account names under 科目名/補助名; its
     ''' F9 output dialog shows its guide text; once it has closed, F12 from the keyboard closes the list and then the check screen.
     ''' </summary>
     <Fact>
@@ -56,6 +57,8 @@ Public Class KcCheckJobTests
         Dim ticked As Boolean
         Dim closed As String = Nothing
         Dim rows As New List(Of String)()
+        Dim taxes As New List(Of String)()
+        Dim nameHeading As String = Nothing
         Dim guide As String = Nothing
         Dim job As New BMenuJob(Function(f)
                                     If f.Name = "frmZaiKcErrorCheckListOutput" Then guide = f.Controls.Find("JalnorexFixGuide1", True).Single().Controls(0).Text
@@ -94,7 +97,10 @@ Public Class KcCheckJobTests
                                                        Dim grid = DirectCast(control.Controls.Find("dgdShiwakeErrorList", True).Single(), MultiRowSheet)
                                                        For r As Integer = 0 To grid.MaxMRows - 1
                                                            rows.Add(grid(r, 0, 0).Text & ":" & grid(r, 9, 0).Text)
+                                                           taxes.Add(grid(r, 8, 0).Text & "/" & grid(r, 8, 1).Text)
                                                        Next
+                                                       Dim heading = DirectCast(list.Controls.Find("dgdHeaderArea", True).Single(), MultiRowSheet)
+                                                       nameHeading = heading(0, 4, 0).Text & "/" & heading(0, 4, 1).Text
                                                        BMenuJob.Press(list, 9)
                                                        ' F12 from the keyboard closes the list, and then the check screen under it
                                                        U2AcrossScreensTests.KeyToFocused(list, Keys.F12)
@@ -108,6 +114,9 @@ Public Class KcCheckJobTests
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
         Assert.True(ticked, "the clicked 実行 cell doesn't show a tick")
         Assert.Equal("高額 1: 901:110,000", pattern & " " & total & ": " & String.Join(" ", rows))
+        ' the credit side's tax words (input kind and category; rate) under its heading, and the account name under 科目名
+        Assert.Equal("抜 課税売上/10%", String.Join(" ", taxes))
+        Assert.Equal("科目名/補助名", nameHeading)
         Assert.Equal("仕訳エラーチェックリストを出力します。出力する帳表、出力の種類と、チェック期間・実施ユーザ名・実施日時を出力するかを選んでください。", guide)
         Assert.Equal("list screen", closed)
     End Sub
