@@ -5,7 +5,8 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' <summary>
 ''' The journal list job of 019 (mnuSpShiwakeList, frmZaiSpShiwakeList): the screen first asks for the months in
 ''' frmZaiSpTsukiShitei; answered with April to April of the current period and OK, the list shows the client's
-''' vouchers of that month. Two vouchers of the test's own are seeded and removed at the end.
+''' vouchers of that month, headed in words with each value under its heading (the first, 4/20 現金 4,321). Two vouchers of the
+''' test's own are seeded and removed at the end.
 ''' </summary>
 <Collection("Database")>
 Public Class BSpShiwakeListJobTests
@@ -13,6 +14,7 @@ Public Class BSpShiwakeListJobTests
     <Fact>
     Public Sub TheListShowsTheVouchersOfTheChosenMonths()
         Dim shown As New List(Of Integer)()
+        Dim headings As String = Nothing, first As String = Nothing
         Dim job As New BMenuJob(Function(f)
                                     If f.Name <> "frmZaiSpTsukiShitei" Then Return BMenuJob.Yes(f)
                                     DirectCast(f.Controls.Find("uclFromDenpyoMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
@@ -31,6 +33,10 @@ Public Class BSpShiwakeListJobTests
                                                 If screen Is Nothing Then Return
                                                 Dim list As DataTable = DirectCast(DirectCast(screen.Controls.Find("dgdShiwakeDenpyo", True).Single(), Jalnorex.Ixvorio.Framework.UI.JalnorexMultiRowSheetEx).DataSource, DataTable)
                                                 shown.AddRange(list.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("SerialNumber"))))
+                                                Dim grid = DirectCast(screen.Controls.Find("dgdShiwakeDenpyo", True).Single(), GrapeCity.Win.ElTabelle.MultiRowSheet)
+                                                headings = String.Join(" ", BMenuJob.GridView(grid).Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Take(4).Select(Function(c) c.HeaderText))
+                                                Dim at As Integer = list.Rows.Cast(Of DataRow)().ToList().FindIndex(Function(r) CInt(r("SerialNumber")) = 99431)
+                                                first = String.Join("|", {1, 2, 3, 4, 9}.Select(Function(c) grid(at, c, 0).Text))
                                             End Sub)
             Finally
                 Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = @p0 AND NaibuID = @p1 AND SerialNumber IN (@p2, @p3)", "0001", 1, 99431, 99432)
@@ -39,6 +45,9 @@ Public Class BSpShiwakeListJobTests
         Assert.Empty(job.Errors)
         Assert.Contains(99431, shown)
         Assert.Contains(99432, shown)
+        ' headed in words, each value under its own heading: month, day, debit account code and name, amount
+        Assert.Equal("伝票番号 月 日 借方科目", headings)
+        Assert.Equal("4|20|111|現金|4,321", first)
     End Sub
 
     Private Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)
