@@ -80,12 +80,16 @@ Public Class CCfPeriodReportsTests
         Assert.Contains("CFChoseiName: 営業収入", line)
     End Sub
 
-    ''' <summary>08-53 現金同等物調整内容一覧表: the cash-equivalents row with its title and the voucher's cash at the period's end.</summary>
+    ''' <summary>08-53 現金同等物調整内容一覧表: its five rows with their titles, the voucher's cash at the period's end in the balance
+    ''' sheet's row and in the cash of the statement, none in the deposits kept out.</summary>
     <Fact>
     Public Sub CashEquivalentsListPrintsTheRowWithItsCash()
         Dim report As String = PrintAfterPeriod("mnuCfGenkinDotobutsuNaiyoOutput", "ZaiCfGenkinDotobutsuNaiyoOutputEdit")
-        Assert.Contains("DataTitle1: 現金及び現金同等物", report)
-        Assert.Contains("KimatsuZandaka1: 110,000", report)
+        For Each shown In {"DataTitle1: 貸借対照表の現預金残高", "DataTitle2: 資金に加えない預金残高", "DataTitle3: 有価証券の資金の加算高",
+                           "DataTitle41: 現金及び現金同等物", "DataTitle42: （１－２＋３）", "DataTitle51: キャッシュフロー計算上の", "DataTitle52: 現金及び現金同等物",
+                           "KimatsuZandaka1: 110,000", "KimatsuZandaka2: 0", "KimatsuZandaka4: 110,000", "KimatsuZandaka5: 110,000"}
+            Assert.Contains(shown, report)
+        Next
     End Sub
 
 End Class
