@@ -5227,87 +5227,47 @@ CREATE TABLE [V_ZaiShiwakeDenpyoOutputBase] (
     [SerialNumber] int NULL
 );
 
--- V_ZaiShiwakeJishoMeisai: typed DataSet VZaiShiwakeJishoMeisaiData.Designer.vb (view in the original database; a table here)
-CREATE TABLE [V_ZaiShiwakeJishoMeisai] (
-    [JimushoID] nvarchar(20) NULL,
-    [NaibuID] int NULL,
-    [JishoID] int NULL,
-    [JishoCode] nvarchar(20) NULL,
-    [TorihikiTekiyoName] nvarchar(100) NULL,
-    [TorihikiTekiyoNameFurigana] nvarchar(100) NULL,
-    [MeisaiID] int NULL,
-    [KariKamokuNaibuID] int NULL,
-    [KariHojoNaibuID] int NULL,
-    [KariBumonNaibuID] int NULL,
-    [KariInputKbn] nvarchar(2) NULL,
-    [KariZeiritsuKbn] nvarchar(2) NULL,
-    [KariKazeiKbn] int NULL,
-    [KariSeikyuKbn] nvarchar(2) NULL,
-    [KashiKamokuNaibuID] int NULL,
-    [KashiHojoNaibuID] int NULL,
-    [KashiBumonNaibuID] int NULL,
-    [KashiInputKbn] nvarchar(2) NULL,
-    [KashiZeiritsuKbn] nvarchar(2) NULL,
-    [KashiKazeiKbn] int NULL,
-    [KashiSeikyuKbn] nvarchar(2) NULL,
-    [Kingaku] decimal(15,0) NULL,
-    [ShohizeiKingaku] decimal(15,0) NULL,
-    [Tekiyo] nvarchar(400) NULL,
-    [TokureiName] nvarchar(100) NULL,
-    [IsZeigakuOverWrite] bit NULL,
-    [IsZeigakuDenpyoOmit] bit NULL,
-    [InvoiceNumber] nvarchar(20) NULL,
-    [TorihikisakiCode] nvarchar(20) NULL,
-    [RowVersion] timestamp,
-    [LastUpdateUserID] nvarchar(20) NULL,
-    [LastUpdateTime] datetime NULL,
-    [KariKamokuCode] int NULL,
-    [KariKamokuCodeChar] nvarchar(100) NULL,
-    [KariKamokuName] nvarchar(100) NULL,
-    [KariHojoShiyoKbn] bit NULL,
-    [KariHojoCode] nvarchar(20) NULL,
-    [KariHojoName] nvarchar(100) NULL,
-    [KariBumonCode] nvarchar(20) NULL,
-    [KariBumonName] nvarchar(100) NULL,
-    [KariInputKbnName1] nvarchar(100) NULL,
-    [KariInputKbnName2] nvarchar(100) NULL,
-    [KariInputKbnName3] nvarchar(100) NULL,
-    [KariZeiritsu] decimal(9,4) NULL,
-    [KariZeiritsuName] nvarchar(100) NULL,
-    [KariZeiritsuReplaceName] nvarchar(100) NULL,
-    [KariKazeiKbnName1] nvarchar(100) NULL,
-    [KariKazeiKbnName2] nvarchar(100) NULL,
-    [KariSeikyuKbnCode] int NULL,
-    [KariSeikyuKbnName] nvarchar(100) NULL,
-    [KariSeikyuKbnName2] nvarchar(100) NULL,
-    [KariSeikyuKbnName3] nvarchar(100) NULL,
-    [KariBumonShiyoKbn] bit NULL,
-    [KashiKamokuCode] int NULL,
-    [KashiKamokuCodeChar] nvarchar(100) NULL,
-    [KashiKamokuName] nvarchar(100) NULL,
-    [KashiHojoShiyoKbn] bit NULL,
-    [KashiHojoCode] nvarchar(20) NULL,
-    [KashiHojoName] nvarchar(100) NULL,
-    [KashiBumonCode] nvarchar(20) NULL,
-    [KashiBumonName] nvarchar(100) NULL,
-    [KashiInputKbnName1] nvarchar(100) NULL,
-    [KashiInputKbnName2] nvarchar(100) NULL,
-    [KashiInputKbnName3] nvarchar(100) NULL,
-    [KashiZeiritsu] decimal(9,4) NULL,
-    [KashiZeiritsuName] nvarchar(100) NULL,
-    [KashiZeiritsuReplaceName] nvarchar(100) NULL,
-    [KashiKazeiKbnName1] nvarchar(100) NULL,
-    [KashiKazeiKbnName2] nvarchar(100) NULL,
-    [KashiSeikyuKbnCode] int NULL,
-    [KashiSeikyuKbnName] nvarchar(100) NULL,
-    [KashiSeikyuKbnName2] nvarchar(100) NULL,
-    [KashiSeikyuKbnName3] nvarchar(100) NULL,
-    [KashiBumonShiyoKbn] bit NULL,
-    [ShohizeiTorihikiKbn] nvarchar(2) NULL,
-    [KessanKbn] nvarchar(2) NULL,
-    [NaibuTorihikiKbn] bit NULL,
-    [InputStyleKbn] nvarchar(2) NULL
-);
+-- V_ZaiShiwakeJishoMeisai: the dictionary entries' lines as 007 VZaiShiwakeJishoMeisaiDac reads them (003's entry screen
+-- opens a saved entry from them): a view here, as V_ZaiShiwakeDenpyoInput, with the columns of its typed DataSet
+-- (VZaiShiwakeJishoMeisaiData.Designer.vb). Each line of M_ZaiShiwakeJishoMeisai with its entry's code and names
+-- (M_ZaiShiwakeJisho, single-entry style 0), each side's account code/char/display name/sub-account use, sub-account
+-- code/display name and department code/name from those masters, as the screen puts them in a line it confirms; the other
+-- derived columns are NULL: how the original view derived them is not in the code.
+CREATE VIEW V_ZaiShiwakeJishoMeisai AS
+SELECT M.JimushoID, M.NaibuID, M.JishoID, J.JishoCode, J.TorihikiTekiyoName, J.TorihikiTekiyoNameFurigana, M.MeisaiID,
+       M.KariKamokuNaibuID, M.KariHojoNaibuID, M.KariBumonNaibuID, M.KariInputKbn, M.KariZeiritsuKbn, M.KariKazeiKbn, M.KariSeikyuKbn,
+       M.KashiKamokuNaibuID, M.KashiHojoNaibuID, M.KashiBumonNaibuID, M.KashiInputKbn, M.KashiZeiritsuKbn, M.KashiKazeiKbn, M.KashiSeikyuKbn,
+       M.Kingaku, M.ShohizeiKingaku, M.Tekiyo, M.TokureiName, M.IsZeigakuOverWrite, M.IsZeigakuDenpyoOmit, M.InvoiceNumber,
+       CAST(NULL AS nvarchar(20)) AS TorihikisakiCode, M.RowVersion, M.LastUpdateUserID, M.LastUpdateTime,
+       RK.KamokuCode AS KariKamokuCode, RK.KamokuCodeChar AS KariKamokuCodeChar, RK.HyojiName AS KariKamokuName,
+       RK.HojoShiyoKbn AS KariHojoShiyoKbn, RH.HojoCode AS KariHojoCode, RH.HyojiName AS KariHojoName,
+       RB.BumonCode AS KariBumonCode, RB.BumonName AS KariBumonName,
+       CAST(NULL AS nvarchar(100)) AS KariInputKbnName1, CAST(NULL AS nvarchar(100)) AS KariInputKbnName2, CAST(NULL AS nvarchar(100)) AS KariInputKbnName3,
+       CAST(NULL AS decimal(9,4)) AS KariZeiritsu, CAST(NULL AS nvarchar(100)) AS KariZeiritsuName, CAST(NULL AS nvarchar(100)) AS KariZeiritsuReplaceName,
+       CAST(NULL AS nvarchar(100)) AS KariKazeiKbnName1, CAST(NULL AS nvarchar(100)) AS KariKazeiKbnName2,
+       CAST(NULL AS int) AS KariSeikyuKbnCode, CAST(NULL AS nvarchar(100)) AS KariSeikyuKbnName, CAST(NULL AS nvarchar(100)) AS KariSeikyuKbnName2,
+       CAST(NULL AS nvarchar(100)) AS KariSeikyuKbnName3, RK.BumonShiyoKbn AS KariBumonShiyoKbn,
+       SK.KamokuCode AS KashiKamokuCode, SK.KamokuCodeChar AS KashiKamokuCodeChar, SK.HyojiName AS KashiKamokuName,
+       SK.HojoShiyoKbn AS KashiHojoShiyoKbn, SH.HojoCode AS KashiHojoCode, SH.HyojiName AS KashiHojoName,
+       SB.BumonCode AS KashiBumonCode, SB.BumonName AS KashiBumonName,
+       CAST(NULL AS nvarchar(100)) AS KashiInputKbnName1, CAST(NULL AS nvarchar(100)) AS KashiInputKbnName2, CAST(NULL AS nvarchar(100)) AS KashiInputKbnName3,
+       CAST(NULL AS decimal(9,4)) AS KashiZeiritsu, CAST(NULL AS nvarchar(100)) AS KashiZeiritsuName, CAST(NULL AS nvarchar(100)) AS KashiZeiritsuReplaceName,
+       CAST(NULL AS nvarchar(100)) AS KashiKazeiKbnName1, CAST(NULL AS nvarchar(100)) AS KashiKazeiKbnName2,
+       CAST(NULL AS int) AS KashiSeikyuKbnCode, CAST(NULL AS nvarchar(100)) AS KashiSeikyuKbnName, CAST(NULL AS nvarchar(100)) AS KashiSeikyuKbnName2,
+       CAST(NULL AS nvarchar(100)) AS KashiSeikyuKbnName3, SK.BumonShiyoKbn AS KashiBumonShiyoKbn,
+       CAST(NULL AS nvarchar(2)) AS ShohizeiTorihikiKbn, CAST(NULL AS nvarchar(2)) AS KessanKbn, CAST(NULL AS bit) AS NaibuTorihikiKbn,
+       CAST(NULL AS nvarchar(2)) AS InputStyleKbn
+  FROM M_ZaiShiwakeJishoMeisai AS M
+  JOIN M_ZaiShiwakeJisho AS J ON J.JimushoID = M.JimushoID AND J.NaibuID = M.NaibuID AND J.EntryStyleKbn = '0' AND J.JishoID = M.JishoID
+  LEFT JOIN M_ZaiKanjoKamoku AS RK ON RK.JimushoID = M.JimushoID AND RK.NaibuID = M.NaibuID AND RK.KamokuNaibuID = M.KariKamokuNaibuID
+  LEFT JOIN M_ZaiHojoKamoku AS RH ON RH.JimushoID = M.JimushoID AND RH.NaibuID = M.NaibuID AND RH.KamokuNaibuID = M.KariKamokuNaibuID
+                              AND RH.HojoNaibuID = M.KariHojoNaibuID
+  LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS RB ON RB.JimushoID = M.JimushoID AND RB.NaibuID = M.NaibuID AND RB.BumonNaibuID = M.KariBumonNaibuID
+  LEFT JOIN M_ZaiKanjoKamoku AS SK ON SK.JimushoID = M.JimushoID AND SK.NaibuID = M.NaibuID AND SK.KamokuNaibuID = M.KashiKamokuNaibuID
+  LEFT JOIN M_ZaiHojoKamoku AS SH ON SH.JimushoID = M.JimushoID AND SH.NaibuID = M.NaibuID AND SH.KamokuNaibuID = M.KashiKamokuNaibuID
+                              AND SH.HojoNaibuID = M.KashiHojoNaibuID
+  LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS SB ON SB.JimushoID = M.JimushoID AND SB.NaibuID = M.NaibuID AND SB.BumonNaibuID = M.KashiBumonNaibuID
+GO
 
 -- T_ShzKentoInfo: columns from the SQL of ZaiShKentouInputDac.vb (066)
 CREATE TABLE [T_ShzKentoInfo] (

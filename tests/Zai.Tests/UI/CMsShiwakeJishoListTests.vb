@@ -119,4 +119,58 @@ Public Class CMsShiwakeJishoListTests
         Assert.True(outside = "", "out of view: " & outside)
     End Sub
 
+    ''' <summary>
+    ''' 01-36: an entry typed on 設定's blank entry (001 JISHO1, 131 / 511 110,000, 行確定) and saved on closing; 設定 on its line
+    ''' of the list opens it again with its name and line, and closing it leaves the entry and its line stored.
+    ''' </summary>
+    <Fact>
+    Public Sub ASavedEntryOpensAgainWithItsNameAndLines()
+        Dim context = Program.CreateMenu().UserContext
+        Dim name As String = Nothing, listed As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            job.Run("mnuMsShiwakeJishoList", Sub(frm)
+                                                 BMenuJob.Click(frm.Controls.Find("dgdShiwakeJisho", True)(0), 3, 0)
+                                                 Dim entry As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "frmZaiMsShiwakeJishoZaimu2Input" AndAlso Not f.IsDisposed)
+                                                 If entry Is Nothing Then Return
+                                                 For Each typed In {({"txtJishoCode", "1"}), ({"txtTorihikiTekiyoName", "JISHO1"}), ({"uclKariKamokuCode", "131"}), ({"uclKashiKamokuCode", "511"}), ({"txtKingaku", "110000"})}
+                                                     Dim field As Control = entry.Controls.Find(typed(0), True)(0)
+                                                     field = If(field.Controls.Find("txtKamokuCode", True).FirstOrDefault(), field)
+                                                     BMenuJob.Type(field, typed(1))
+                                                     GetType(Control).GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(field, New Object() {Keys.Tab})
+                                                     Application.DoEvents()
+                                                 Next
+                                                 DirectCast(entry.Controls.Find("btnGyoAffirmation", True)(0), Button).PerformClick()
+                                                 Application.DoEvents()
+                                                 entry.Close()
+                                                 Application.DoEvents()
+                                                 Dim list As Form = If(Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "frmZaiMsShiwakeJishoList" AndAlso Not f.IsDisposed), job.Open("mnuMsShiwakeJishoList"))
+                                                 If list Is Nothing Then Return
+                                                 Dim grid = DirectCast(list.Controls.Find("dgdShiwakeJisho", True)(0), JalnorexMultiRowSheetEx)
+                                                 Dim r As Integer = Enumerable.Range(0, grid.MaxMRows).Where(Function(i) grid(i, 0, 0).Text = "001").DefaultIfEmpty(-1).First()
+                                                 If r < 0 Then Return
+                                                 BMenuJob.Click(grid, 3, r)
+                                                 entry = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "frmZaiMsShiwakeJishoZaimu2Input" AndAlso Not f.IsDisposed)
+                                                 If entry Is Nothing Then Return
+                                                 name = entry.Controls.Find("txtTorihikiTekiyoName", True)(0).Text
+                                                 Dim lines = DirectCast(entry.Controls.Find("dgdShiwakeJishoMeisai", True)(0), JalnorexMultiRowSheetEx)
+                                                 Dim view = BMenuJob.GridView(lines)
+                                                 listed = String.Join("|", Enumerable.Range(0, lines.MaxMRows).Where(Function(i) lines(i, 2, 0).Text <> "").Select(Function(i) String.Join(",", Enumerable.Range(0, view.ColumnCount).Where(Function(c) view.Columns(c).Visible AndAlso lines(i, c, 0).Text <> "").Select(Function(c) view.Columns(c).HeaderText & "=" & lines(i, c, 0).Text))))
+                                                 entry.Close()
+                                                 Application.DoEvents()
+                                             End Sub)
+            Assert.Empty(job.Errors)
+            Assert.Equal("JISHO1", name)
+            Assert.Equal("借方=131,科目名=普通預金,貸方=511,科目名=売上高,金額=110,000", listed)
+            Dim stored = DirectCast(New ZaiShiwakeJishoDac().SelectInfo(context.JimushoID, context.Komonsaki.NaibuID), ZaiShiwakeJishoData).M_ZaiShiwakeJisho.Cast(Of ZaiShiwakeJishoData.M_ZaiShiwakeJishoRow)().Where(Function(j) j.JishoCode.TrimStart("0"c) = "1" AndAlso j.EntryStyleKbn = "0").ToArray()
+            Assert.Equal(1, stored.Length)
+            Assert.Equal(1, New VZaiShiwakeJishoMeisaiDac().SelectInfo(context.JimushoID, context.Komonsaki.NaibuID, stored(0).JishoID).Tables(0).Rows.Count)
+        Finally
+            For Each j In DirectCast(New ZaiShiwakeJishoDac().SelectInfo(context.JimushoID, context.Komonsaki.NaibuID), ZaiShiwakeJishoData).M_ZaiShiwakeJisho.Cast(Of ZaiShiwakeJishoData.M_ZaiShiwakeJishoRow)().Where(Function(x) x.JishoCode.TrimStart("0"c) = "1" AndAlso x.EntryStyleKbn = "0").ToArray()
+                Call New ZaiShiwakeJishoDac().DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID, 0, j.JishoID)
+                Call New Jalnorex.Ixvorio.Zai.Fw2.DataAccess.ZaiFw2ShiwakeJishoMeisaiDac().DeleteInfoFw2JishoID(context.JimushoID, context.Komonsaki.NaibuID, j.JishoID)
+            Next
+        End Try
+    End Sub
+
 End Class
