@@ -50,4 +50,45 @@ Public Class CMsZandakaInputTests
         Assert.Equal(New String() {"1 50000", "4 50000"}, stored.ToArray())
     End Sub
 
+    ''' <summary>
+    ''' 01-37: 111's opening balance typed alone (50,000, no credit to match) and the screen closed: the mismatch is told with
+    ''' the question its Yes answers (going back to the input, which keeps the screen), and No saves the balance and closes.
+    ''' </summary>
+    <Fact>
+    Public Sub AnUnbalancedCloseAsksToGoBackAndNoSaves()
+        Dim stored As New List(Of String)()
+        Dim job As New BMenuJob(Function(f) TypeOf f IsNot FormBase AndAlso BMenuJob.No(f))
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                job.Run("mnuMsZandakaInput", Sub(screen)
+                                                 Dim sheet = DirectCast(screen.Controls.Find("shtKamokuZandakaTsuki", True).Single(), JalnorexSheetEx)
+                                                 Dim view As DataGridView = sheet.Controls.OfType(Of DataGridView)().Single()
+                                                 Dim row As Integer = Enumerable.Range(0, sheet.MaxRows).First(Function(r) sheet(0, r).Text = "111")
+                                                 sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(4, row)
+                                                 sheet.EditState = True
+                                                 view.EditingControl.Text = "50000"
+                                                 sheet.EditState = False
+                                                 Application.DoEvents()
+                                                 screen.Close()
+                                                 Application.DoEvents()
+                                             End Sub)
+                Using cmd As New SqlCommand("SELECT KamokuNaibuID, KishuZandaka FROM M_ZaiKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 1 AND KiKbn = '1'", con)
+                    Using reader As SqlDataReader = cmd.ExecuteReader()
+                        While reader.Read()
+                            stored.Add(String.Format("{0} {1:0}", reader(0), reader(1)))
+                        End While
+                    End Using
+                End Using
+            Finally
+                Using cmd As New SqlCommand("DELETE FROM M_ZaiKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 1", con)
+                    cmd.ExecuteNonQuery()
+                End Using
+            End Try
+        End Using
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Contains(job.Messages, Function(m) m.Contains("50,000") AndAlso m.Contains("一致しません。入力に戻って修正しますか？"))
+        Assert.Equal(New String() {"1 50000"}, stored.ToArray())
+    End Sub
+
 End Class
