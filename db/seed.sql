@@ -318,7 +318,7 @@ INSERT INTO M_FwkFixGuide (GuideID, GuideInfo, FormID, LastUpdateUserID, LastUpd
 -- closing statements' paper '0' 勘定式 (the first choice of 058 frmZaiFw2KessanYoshikiSettei), since 006 frmZaiKsOutput
 -- shows its report choices by that value and refuses any other; the equity statement's form '0' 横型 (the first choice of
 -- that screen's 出力形式), since 032 ZaiKsCreateChukanKessanBusinessLogic prints the statement only for a form it knows
-INSERT INTO M_ZaiOutputStyle (JimushoID, NaibuID, ShKeisanUchiZeigaiPLKamokuOutputKbn, ShisanhyoPaperKbn, ShisanhyoGyokanKbn, YosanKanriHyoPaperKbn, YosanKanriHyoSonnekiOutput, YosanKanriHyoSeizoOutput, KessanYoshiShuruiKbn, KessanOutPutTypeKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 0, N'1', N'0', N'0', 1, 1, N'0', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiOutputStyle (JimushoID, NaibuID, ShKeisanUchiZeigaiPLKamokuOutputKbn, ShisanhyoPaperKbn, ShisanhyoGyokanKbn, YosanKanriHyoPaperKbn, YosanKanriHyoSonnekiOutput, YosanKanriHyoSeizoOutput, KessanYoshiShuruiKbn, KessanOutPutTypeKbn, CheckListZeigakuGedanOutputKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 0, N'1', N'0', N'0', 1, 1, N'0', N'0', N'2', N'zai01', N'2026-04-01');
 -- the comparison statements' styles at their style screens' first choices (058 frmZaiFw2GokiTaihi*YoshikiSettei,
 -- frmZaiFw2SankiHikakuSonnekiYoshikiSettei, frmZaiFw2BumonSankiHikakuSonnekiSettei, frmZaiFw2BumonNikiHikakuSonnekiSettei): closing
 -- entries included, yen, occurrence amounts, earlier periods at their year-end ('0', 032/087 read month 13), trend base the period

@@ -64,6 +64,37 @@ Namespace UI
             Assert.Contains("7,531", printed)
         End Sub
 
+        ''' <summary>
+        ''' 02-35: April's voucher 普通預金 to 売上高 110,000 at the credit side's 10% outside tax (11,000 kept in the voucher, as
+        ''' 02-31 saves it), printed by F9 with April as the output months: its line shows the tax 11,000 in the 消費税額 column.
+        ''' </summary>
+        <Fact>
+        Public Sub F9PrintsTheVouchersTax()
+            Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
+            Directory.CreateDirectory(dir)
+            Dim before = Directory.GetFiles(dir)
+            Dim job As New BMenuJob(Function(f) False)
+            Try
+                Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, InputSortNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
+                        "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
+                        "VALUES ('0001', 1, 99862, 0, '0', 862, 99862, @p0, 2, 0, 110000, 110000, 0, 0, '0', '0', 0, '2', 5, 0, 110000, 110000, 11000, 0, '1', '5', 10, '1', 110000, N'checklist tax', 0, 1)", New Date(2026, 4, 10))
+                job.Run("mnuSwCheckListOutput", Sub(f)
+                                                    DirectCast(f.Controls.Find("optPdf", True)(0), RadioButton).Checked = True
+                                                    DirectCast(f.Controls.Find("uclOutputFromMonth", True)(0), ZaiFwTsukiAppointTextEditor).Value = 4
+                                                    DirectCast(f.Controls.Find("uclOutputToMonth", True)(0), ZaiFwTsukiAppointTextEditor).Value = 4
+                                                    BMenuJob.Press(f, 9)
+                                                End Sub)
+            Finally
+                Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99862")
+            End Try
+            Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+            Dim printed As String = Directory.GetFiles(dir).Except(before).Select(Function(p) File.ReadAllText(p)).
+                                    SingleOrDefault(Function(t) t.StartsWith("Report: ZaiSwCheckList"))
+            Assert.True(printed IsNot Nothing, "no check list was printed")
+            Dim line As String = printed.Split({vbLf}, StringSplitOptions.None).FirstOrDefault(Function(l) l.Contains("Shohizeigaku"))
+            Assert.True(printed.Contains("11,000"), "the tax is not printed: " & line)
+        End Sub
+
     End Class
 
 End Namespace
