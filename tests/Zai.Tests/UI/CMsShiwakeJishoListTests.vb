@@ -120,7 +120,7 @@ Public Class CMsShiwakeJishoListTests
     End Sub
 
     ''' <summary>
-    ''' 01-36: an entry typed on 設定's blank entry (001 JISHO1, 131 / 511 110,000, 行確定) and saved on closing; 設定 on its line
+    ''' 01-36: an entry typed on the blank entry 設定 opens on the list's first free line (its code as offered, JISHO1, 131 / 511 110,000, 行確定) and saved on closing; 設定 on its line
     ''' of the list opens it again with its name and line, and closing it leaves the entry and its line stored.
     ''' </summary>
     <Fact>
@@ -130,10 +130,12 @@ Public Class CMsShiwakeJishoListTests
         Dim job As New BMenuJob(Function(f) False)
         Try
             job.Run("mnuMsShiwakeJishoList", Sub(frm)
-                                                 BMenuJob.Click(frm.Controls.Find("dgdShiwakeJisho", True)(0), 3, 0)
+                                                 ' 設定 on the list's first free line: a blank entry with the next free code.
+                                                 Dim first = DirectCast(frm.Controls.Find("dgdShiwakeJisho", True)(0), JalnorexMultiRowSheetEx)
+                                                 BMenuJob.Click(first, 3, Enumerable.Range(0, first.MaxMRows).First(Function(i) first(i, 0, 0).Text = ""))
                                                  Dim entry As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "frmZaiMsShiwakeJishoZaimu2Input" AndAlso Not f.IsDisposed)
                                                  If entry Is Nothing Then Return
-                                                 For Each typed In {({"txtJishoCode", "1"}), ({"txtTorihikiTekiyoName", "JISHO1"}), ({"uclKariKamokuCode", "131"}), ({"uclKashiKamokuCode", "511"}), ({"txtKingaku", "110000"})}
+                                                 For Each typed In {({"txtTorihikiTekiyoName", "JISHO1"}), ({"uclKariKamokuCode", "131"}), ({"uclKashiKamokuCode", "511"}), ({"txtKingaku", "110000"})}
                                                      Dim field As Control = entry.Controls.Find(typed(0), True)(0)
                                                      field = If(field.Controls.Find("txtKamokuCode", True).FirstOrDefault(), field)
                                                      BMenuJob.Type(field, typed(1))
@@ -147,7 +149,7 @@ Public Class CMsShiwakeJishoListTests
                                                  Dim list As Form = If(Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "frmZaiMsShiwakeJishoList" AndAlso Not f.IsDisposed), job.Open("mnuMsShiwakeJishoList"))
                                                  If list Is Nothing Then Return
                                                  Dim grid = DirectCast(list.Controls.Find("dgdShiwakeJisho", True)(0), JalnorexMultiRowSheetEx)
-                                                 Dim r As Integer = Enumerable.Range(0, grid.MaxMRows).Where(Function(i) grid(i, 0, 0).Text = "001").DefaultIfEmpty(-1).First()
+                                                 Dim r As Integer = Enumerable.Range(0, grid.MaxMRows).Where(Function(i) grid(i, 1, 0).Text = "JISHO1").DefaultIfEmpty(-1).First()
                                                  If r < 0 Then Return
                                                  BMenuJob.Click(grid, 3, r)
                                                  entry = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "frmZaiMsShiwakeJishoZaimu2Input" AndAlso Not f.IsDisposed)
@@ -162,11 +164,11 @@ Public Class CMsShiwakeJishoListTests
             Assert.Empty(job.Errors)
             Assert.Equal("JISHO1", name)
             Assert.Equal("借方=131,科目名=普通預金,貸方=511,科目名=売上高,金額=110,000", listed)
-            Dim stored = DirectCast(New ZaiShiwakeJishoDac().SelectInfo(context.JimushoID, context.Komonsaki.NaibuID), ZaiShiwakeJishoData).M_ZaiShiwakeJisho.Cast(Of ZaiShiwakeJishoData.M_ZaiShiwakeJishoRow)().Where(Function(j) j.JishoCode.TrimStart("0"c) = "1" AndAlso j.EntryStyleKbn = "0").ToArray()
+            Dim stored = DirectCast(New ZaiShiwakeJishoDac().SelectInfo(context.JimushoID, context.Komonsaki.NaibuID), ZaiShiwakeJishoData).M_ZaiShiwakeJisho.Cast(Of ZaiShiwakeJishoData.M_ZaiShiwakeJishoRow)().Where(Function(j) j.TorihikiTekiyoName = "JISHO1" AndAlso j.EntryStyleKbn = "0").ToArray()
             Assert.Equal(1, stored.Length)
             Assert.Equal(1, New VZaiShiwakeJishoMeisaiDac().SelectInfo(context.JimushoID, context.Komonsaki.NaibuID, stored(0).JishoID).Tables(0).Rows.Count)
         Finally
-            For Each j In DirectCast(New ZaiShiwakeJishoDac().SelectInfo(context.JimushoID, context.Komonsaki.NaibuID), ZaiShiwakeJishoData).M_ZaiShiwakeJisho.Cast(Of ZaiShiwakeJishoData.M_ZaiShiwakeJishoRow)().Where(Function(x) x.JishoCode.TrimStart("0"c) = "1" AndAlso x.EntryStyleKbn = "0").ToArray()
+            For Each j In DirectCast(New ZaiShiwakeJishoDac().SelectInfo(context.JimushoID, context.Komonsaki.NaibuID), ZaiShiwakeJishoData).M_ZaiShiwakeJisho.Cast(Of ZaiShiwakeJishoData.M_ZaiShiwakeJishoRow)().Where(Function(x) x.TorihikiTekiyoName = "JISHO1" AndAlso x.EntryStyleKbn = "0").ToArray()
                 Call New ZaiShiwakeJishoDac().DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID, 0, j.JishoID)
                 Call New Jalnorex.Ixvorio.Zai.Fw2.DataAccess.ZaiFw2ShiwakeJishoMeisaiDac().DeleteInfoFw2JishoID(context.JimushoID, context.Komonsaki.NaibuID, j.JishoID)
             Next
