@@ -318,7 +318,7 @@ INSERT INTO M_FwkFixGuide (GuideID, GuideInfo, FormID, LastUpdateUserID, LastUpd
 -- closing statements' paper '0' 勘定式 (the first choice of 058 frmZaiFw2KessanYoshikiSettei), since 006 frmZaiKsOutput
 -- shows its report choices by that value and refuses any other; the equity statement's form '0' 横型 (the first choice of
 -- that screen's 出力形式), since 032 ZaiKsCreateChukanKessanBusinessLogic prints the statement only for a form it knows
-INSERT INTO M_ZaiOutputStyle (JimushoID, NaibuID, ShKeisanUchiZeigaiPLKamokuOutputKbn, ShisanhyoPaperKbn, ShisanhyoGyokanKbn, YosanKanriHyoPaperKbn, YosanKanriHyoSonnekiOutput, YosanKanriHyoSeizoOutput, KessanYoshiShuruiKbn, KessanOutPutTypeKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 0, N'1', N'0', N'0', 1, 1, N'0', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiOutputStyle (JimushoID, NaibuID, ShKeisanUchiZeigaiPLKamokuOutputKbn, ShisanhyoPaperKbn, ShisanhyoGyokanKbn, YosanKanriHyoPaperKbn, YosanKanriHyoSonnekiOutput, YosanKanriHyoSeizoOutput, KessanYoshiShuruiKbn, KessanOutPutTypeKbn, CheckListZeigakuGedanOutputKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 0, N'1', N'0', N'0', 1, 1, N'0', N'0', N'2', N'zai01', N'2026-04-01');
 -- the comparison statements' styles at their style screens' first choices (058 frmZaiFw2GokiTaihi*YoshikiSettei,
 -- frmZaiFw2SankiHikakuSonnekiYoshikiSettei, frmZaiFw2BumonSankiHikakuSonnekiSettei, frmZaiFw2BumonNikiHikakuSonnekiSettei): closing
 -- entries included, yen, occurrence amounts, earlier periods at their year-end ('0', 032/087 read month 13), trend base the period
@@ -799,7 +799,7 @@ INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUs
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_BunsanKakunin', N'', N'{KomonsakiName}は{UserID}が分散入力中です（子入力：{SubUserID}）。処理を続けますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_CSVKessanNoMapping', N'', N'引用設定のない科目があります。このまま作成しますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_CfCheckChoseiGaku', N'', N'調整額に差額があります。このまま登録しますか？', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_CfChoseiKamokuClear', N'', N'調整科目の設定をクリアします。よろしいですか？', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_CfChoseiKamokuClear', N'', N'調整科目の金額を残しますか？（「いいえ」で調整科目の金額をクリアします）', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_CfDelChoseiShosai', N'', N'調整の詳細を削除します。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_CfDeleteInyoSettei', N'', N'引用設定を削除します。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_CfDifferenceBsGenkinYokin', N'', N'貸借対照表の現金預金とキャッシュ・フローの期末残高が一致しません。このまま続けますか？', N'zai01', N'2026-04-01');
@@ -807,24 +807,24 @@ INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUs
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_CfSettingKamokuTaikei', N'', N'科目体系が変わっています。キャッシュ・フロー科目を作り直しますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_CfUpdateKamokuInfo', N'', N'キャッシュ・フロー科目情報を更新します。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_ChangeKomonsakiKazeiKbn', N'', N'顧問先の課税区分を変更します。よろしいですか？', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_ChangeNumberDate', N'', N'伝票番号の日付を変更します。よろしいですか？', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_ChangeNumberDate', N'', N'伝票番号・日付が変わっています。入力に戻りますか？（「いいえ」で伝票の全行の伝票番号・日付を変更します）', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_ChukiDelete', N'', N'注記を削除します。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_Clear', N'', N'入力内容をクリアします。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_ClosingPreservationCheck', N'', N'変更内容を保存してから閉じますか？', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_Dai4_5shuMinashiShiire', N'', N'第4種・第5種事業のみなし仕入率で計算します。よろしいですか？', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_Dai5_6shuMinashiShiire', N'', N'第5種・第6種事業のみなし仕入率で計算します。よろしいですか？', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_Dai4_5shuMinashiShiire', N'', N'第4種・第5種事業のみなし仕入率を確認してください。処理を中止しますか？', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_Dai5_6shuMinashiShiire', N'', N'第5種・第6種事業のみなし仕入率を確認してください。処理を中止しますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_Delete', N'', N'削除します。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_DeleteDenpyoBack', N'', N'削除した伝票を元に戻します。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_DeleteProject', N'', N'プロジェクトを削除します。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_DenpyoClearStart', N'', N'伝票の消去を開始します。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_DenpyoKazeiSetStart', N'', N'伝票の課税区分設定を開始します。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_DenshiChoboDeactivation', N'', N'電子帳簿保存の設定を解除します。よろしいですか？', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_DifferenceFurikaeDenpyo', N'', N'振替伝票の借方と貸方の金額が一致しません。このまま登録しますか？', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_DifferenceHojo', N'', N'{Tsuki}月の{KamokuCode} {HyojiName}は勘定残高{Kanjo}と補助残高合計{Hojo}が一致しません。このまま登録しますか？', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_DifferenceKariKashi', N'', N'借方金額{KarikataKingaku}と貸方金額{KashikataKingaku}に差額{Sagaku}があります。このまま登録しますか？', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_DifferenceZandaka', N'', N'{Tsuki}月の借方残高{Kari}と貸方残高{Kashi}が一致しません。このまま登録しますか？', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_DifferenceFurikaeDenpyo', N'', N'振替伝票の借方と貸方の金額が一致しません。このまま終了しますか？', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_DifferenceHojo', N'', N'{Tsuki}月の{KamokuCode} {HyojiName}は勘定残高{Kanjo}と補助残高合計{Hojo}が一致しません。入力に戻って修正しますか？', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_DifferenceKariKashi', N'', N'借方金額{KarikataKingaku}と貸方金額{KashikataKingaku}に差額{Sagaku}があります。入力に戻って修正しますか？', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_DifferenceZandaka', N'', N'{Tsuki}月の借方残高{Kari}と貸方残高{Kashi}が一致しません。入力に戻って修正しますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_Equal13NenIkkatsuFurikae', N'', N'年一括振替は13月に計上されます。よろしいですか？', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_FinancialNoMapping', N'', N'マッピングされていない金融機関があります。このまま続けますか？', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_FinancialNoMapping', N'', N'マッピングされていない金融機関があります。入力に戻って設定しますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_FinancialNoSet', N'', N'金融機関が設定されていません。このまま続けますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_FukugoZandaka', N'', N'複合科目に残高があります。このまま続けますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_HonshitenGappeiStart', N'', N'本支店合併を開始します。よろしいですか？', N'zai01', N'2026-04-01');
@@ -838,17 +838,17 @@ INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUs
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_InnyoDenpyoZandakaKingaku', N'', N'伝票の残高金額を引用します。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_InnyoYakuinInfo', N'', N'役員情報を引用します。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_InputJishoCode', N'', N'辞書コードを入力しますか？', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_InvoiceTokurei3ManOver', N'', N'3万円以上の取引に少額特例を適用しています。このまま登録しますか？', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_InvoiceTokurei3ManOver', N'', N'3万円以上の取引に少額特例を適用しています。入力に戻って修正しますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_InvoiceTokureiNoSet', N'', N'インボイスの特例が設定されていません。このまま登録しますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_InyoSkip', N'', N'引用をスキップします。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_KabunushiA3', N'', N'株主資本等変動計算書をA3で出力しますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_KaikeiDataChushutsuStart', N'', N'会計データの抽出を開始します。よろしいですか？', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_KaikeiDataShosaiHyodaiName', N'', N'表題名を変更します。よろしいですか？', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_KaikeiDataShosaiHyodaiName', N'', N'表題名が入力されていません。入力しますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_KamokuIndexOutput', N'', N'科目インデックスを出力します（{conditions}）。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_KamokuShiyoKbnClear', N'', N'科目の使用区分をクリアします。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_KamokuShiyoKbnReset', N'', N'科目の使用区分を初期状態に戻します。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_KamokuTaikeiHenkoStart', N'', N'科目体系の変更を開始します。よろしいですか？', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_KensakuPatternName', N'', N'検索パターン名を変更します。よろしいですか？', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_KensakuPatternName', N'', N'検索パターン名が入力されていません。入力しますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_KessanBalanceError', N'', N'決算書の貸借が一致しません。このまま続けますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_KessanKabuNotSetColumnName', N'', N'株主資本等変動計算書に列名の設定されていない列があります。このまま続けますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_KessanKabunushiUnMatch', N'', N'株主資本等変動計算書の金額が貸借対照表と一致しません。このまま続けますか？', N'zai01', N'2026-04-01');
@@ -858,35 +858,35 @@ INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUs
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_KingakuClear', N'', N'金額をクリアします。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_MakeFukaInfo', N'', N'付加情報を作成します。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_MappingDuplication', N'', N'マッピングが重複しています。このまま登録しますか？', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_MatchFurikaeDenpyo', N'', N'同じ内容の振替伝票があります。このまま登録しますか？', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_MixHukugoShokuchi', N'', N'複合と諸口が混在しています。このまま登録しますか？', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_MatchFurikaeDenpyo', N'', N'同じ伝票番号・日付の振替伝票があります。入力に戻って修正しますか？', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_MixHukugoShokuchi', N'', N'複合と諸口が混在しています。入力に戻って修正しますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_NnumberingStart', N'', N'伝票番号のナンバリングを開始します。よろしいですか？', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_NoDecisionDenpyo', N'', N'確定していない伝票があります。このまま続けますか？', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_NoDenpyoMeisai', N'', N'伝票に明細がありません。このまま続けますか？', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_NoDecisionDenpyo', N'', N'確定していない明細があります。確定しますか？', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_NoDenpyoMeisai', N'', N'伝票に明細がありません。明細のない仕訳辞書は登録されません（登録済みのものは削除されます）。このまま続けますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_NotImport', N'', N'取り込まれていないデータがあります。このまま終了しますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_NotOutputKamoku1', N'', N'出力されない科目があります（{KamokuList}）。このまま出力しますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_NotOutputKamoku2', N'', N'帳表に出力されない科目があります（{KamokuList}）。このまま登録しますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_OutputMixHukugoShokuchi', N'', N'複合と諸口が混在する伝票があります。このまま出力しますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_OutputNoData', N'', N'出力するデータがありません。空の帳表を出力しますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_PreservationCheck', N'', N'変更内容を保存しますか？', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_Processing', N'', N'処理を実行します。よろしいですか？', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_Processing', N'', N'処理中です。処理が終わるまで待ちますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_ProjectKeisan', N'', N'プロジェクトの計算を開始します。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_RenumberingDenpyoNumber', N'', N'伝票番号を振り直します。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_Save', N'', N'登録します。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_Save2', N'', N'変更内容を登録します。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_SelectClear', N'', N'選択をクリアします。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_ShainShihonA3', N'', N'社員資本等変動計算書をA3で出力しますか？', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_ShiwakeChushutsuPatternName', N'', N'抽出パターン名を変更します。よろしいですか？', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_ShiwakeChushutsuReconfirm', N'', N'同じ名前のファイルがあります。上書きしますか？', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_ShiwakeChushutsuPatternName', N'', N'抽出パターン名が入力されていません。入力しますか？', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_ShiwakeChushutsuReconfirm', N'', N'承認済みの帳票を作成した仕訳があります。このまま抽出しますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_ShiwakeCopy', N'', N'仕訳を複写します。よろしいですか？', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_ShiwakeCopy2', N'', N'選択した仕訳を複写します。よろしいですか？', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_ShiwakeCopy2', N'', N'選択した仕訳を複写します。そのまま複写しますか？（「いいえ」で諸口を使って仕訳を分割します）', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_ShiwakeDataChushutsuStart', N'', N'仕訳データの抽出を開始します。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_ShiwakeDataImportStart', N'', N'仕訳データの取込を開始します。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_ShiwakeFusenCheck', N'', N'付箋の付いた仕訳があります。このまま続けますか？', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_ShiwakeImportReconfirm', N'', N'既に取り込んだデータがあります。もう一度取り込みますか？', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_ShiwakeImportReconfirm', N'', N'既に取り込んだデータがあります。取込を中止しますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_ShiwakeInputKaishiTsuki', N'', N'仕訳入力開始月を変更します。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_ShiwakeJishoAllSelect', N'', N'税率{FromZeiritsu}の仕訳辞書をすべて選択します。よろしいですか？', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_ShiwakeJishoDataNothing', N'', N'対象の仕訳辞書がありません。このまま続けますか？', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_ShiwakeJishoDataNothing', N'', N'対象の仕訳辞書がありません。画面を閉じます。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_SubInputKakunin', N'', N'{KomonsakiName}は{UserID}が処理中です。子入力で開きますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_SwitchSubInput', N'', N'子入力に切り替えます。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_SyoriStart', N'', N'処理を開始します。よろしいですか？', N'zai01', N'2026-04-01');
@@ -896,7 +896,7 @@ INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUs
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_Under13NenIkkatsuFurikae', N'', N'年一括振替を13月より前の月に計上します。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_UnmatchZandaka', N'', N'残高が一致しません。このまま続けますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_WalletNoSet', N'', N'ウォレットが設定されていません。このまま続けますか？', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_YokinNoInput', N'', N'預金口座が入力されていません。このまま続けますか？', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_YokinNoInput', N'', N'預金口座が入力されていません。入力しますか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_YosanInnyoInfo', N'', N'予算を引用します。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_YosanSetteiInfo', N'', N'予算の設定を変更します。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_ZandakaDataImportStart', N'', N'残高データの取込を開始します。よろしいですか？', N'zai01', N'2026-04-01');
