@@ -47,8 +47,13 @@ Public Class ZaiMsKanjoKamokuOutputEdit
         Sections.Add(PageFooter)
     End Sub
 
+    ''' <summary>The account rows the caller's data holds (the account-system original's list hands its own result data)</summary>
+    Protected Overridable Function KanjoKamokuOutput(ByVal customize As Object) As DataTable
+        Return CType(customize, ZaiMsKanjoKamokuOutputResultData).KanjoKamokuOutputDs.C_ZaiKanjoKamokuOutput
+    End Function
+
     Private Sub ZaiMsKanjoKamokuOutputEdit_ReportStart(ByVal sender As Object, ByVal e As EventArgs) Handles Me.ReportStart
-        DataSource = CType(OutputInfo.Customize, ZaiMsKanjoKamokuOutputResultData).KanjoKamokuOutputDs.C_ZaiKanjoKamokuOutput
+        DataSource = KanjoKamokuOutput(OutputInfo.Customize)
         Page.SummaryRunning = SummaryRunning.All
         Page.SummaryType = SummaryType.PageCount
     End Sub

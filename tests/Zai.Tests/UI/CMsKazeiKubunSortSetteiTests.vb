@@ -24,6 +24,22 @@ Public Class CMsKazeiKubunSortSetteiTests
         End Using
     End Function
 
+    ''' <summary>F9 (出力指示) opens the print screen, whose F9 prints the guide's order (PDF): each category's place, code and name.</summary>
+    <Fact>
+    Public Sub F9PrintsTheGuideOrder()
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiMsKazeiKubunOutput" Then Return False
+                                    DirectCast(f.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                    BMenuJob.Press(f, 9)
+                                    Return False
+                                End Function)
+        Dim reports As String() = Printed.Reports("ZaiMsKazeiKubunOutputEdit", Sub() job.Run("mnuMsKazeiKubunSortSettei", Sub(screen) BMenuJob.Press(screen, 9)))
+        Assert.Empty(job.Errors)
+        Dim text As String = Assert.Single(reports)
+        Assert.Contains("消費税課税区分ガイド表示位置一覧表", text)
+        Assert.Matches("TextBox Junban: 2\s+\[[^\]]*\] TextBox KazeiKbn: 10\s+\[[^\]]*\] TextBox Name: 課税売上", text)
+    End Sub
+
     <Fact>
     Public Sub UpOnTheSecondCategorySavesItFirst()
         Dim context = Program.CreateMenu().UserContext

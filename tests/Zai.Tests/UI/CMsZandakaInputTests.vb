@@ -18,17 +18,7 @@ Public Class CMsZandakaInputTests
             con.Open()
             Try
                 job.Run("mnuMsZandakaInput", Sub(screen)
-                                                 Dim sheet = DirectCast(screen.Controls.Find("shtKamokuZandakaTsuki", True).Single(), JalnorexSheetEx)
-                                                 Dim view As DataGridView = sheet.Controls.OfType(Of DataGridView)().Single()
-                                                 For Each code As String In {"111", "311"}
-                                                     Dim row As Integer = Enumerable.Range(0, sheet.MaxRows).First(Function(r) sheet(0, r).Text = code)
-                                                     ' Column 4 is the opening balance (期首残高) of the month sheet.
-                                                     sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(4, row)
-                                                     sheet.EditState = True
-                                                     view.EditingControl.Text = "50000"
-                                                     sheet.EditState = False
-                                                     Application.DoEvents()
-                                                 Next
+                                                 TypeOpeningBalances(screen)
                                                  screen.Close()
                                                  Application.DoEvents()
                                              End Sub)
@@ -48,6 +38,57 @@ Public Class CMsZandakaInputTests
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
         ' 111 is the account with internal ID 1, 311 the one with 4.
         Assert.Equal(New String() {"1 50000", "4 50000"}, stored.ToArray())
+    End Sub
+
+    ''' <summary>
+    ''' 01-37's print (F9 出力指示, frmZaiMsZandakaOutput): with the opening balances typed, 月別 for April and then 連月
+    ''' each print the balance list (PDF) with 現金's 50,000.
+    ''' </summary>
+    <Fact>
+    Public Sub BothStylesPrintTheTypedBalances()
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiMsZandakaOutput" Then Return False
+                                    DirectCast(f.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                    DirectCast(f.Controls.Find("uclMonthShitei", True).Single(), Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor).Value = 4
+                                    BMenuJob.Press(f, 9)
+                                    DirectCast(f.Controls.Find("optOutputStyle1", True).Single(), RadioButton).Checked = True
+                                    BMenuJob.Press(f, 9)
+                                    Return False
+                                End Function)
+        Dim tangetsu As String() = Nothing, rengetsu As String() = Nothing
+        Try
+            rengetsu = Printed.Reports("ZaiMsZandakaRengetsuOutputEdit",
+                                       Sub() tangetsu = Printed.Reports("ZaiMsZandakaTangetsuOutputEdit",
+                                                                        Sub() job.Run("mnuMsZandakaInput", Sub(screen)
+                                                                                                               TypeOpeningBalances(screen)
+                                                                                                               BMenuJob.Press(screen, 9)
+                                                                                                           End Sub)))
+        Finally
+            Db.Exec("DELETE FROM M_ZaiKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID IN (1, 4)")
+        End Try
+        Assert.Empty(job.Errors)
+        Dim text As String = Assert.Single(tangetsu)
+        Assert.Contains("4月分", text)
+        Assert.Contains("TextBox KamokuName: 現金", text)
+        Assert.Contains("TextBox TogetsuZandaka: 50,000", text)
+        text = Assert.Single(rengetsu)
+        Assert.Contains("TextBox KamokuName: 現金", text)
+        Assert.Contains("TextBox Zandaka1: 50,000", text)
+    End Sub
+
+    ''' <summary>Types 50,000 as the opening balance of 現金 (111) and of 買掛金 (311) on the month sheet.</summary>
+    Private Shared Sub TypeOpeningBalances(ByVal screen As Form)
+        Dim sheet = DirectCast(screen.Controls.Find("shtKamokuZandakaTsuki", True).Single(), JalnorexSheetEx)
+        Dim view As DataGridView = sheet.Controls.OfType(Of DataGridView)().Single()
+        For Each code As String In {"111", "311"}
+            Dim row As Integer = Enumerable.Range(0, sheet.MaxRows).First(Function(r) sheet(0, r).Text = code)
+            ' Column 4 is the opening balance (期首残高) of the month sheet.
+            sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(4, row)
+            sheet.EditState = True
+            view.EditingControl.Text = "50000"
+            sheet.EditState = False
+            Application.DoEvents()
+        Next
     End Sub
 
 End Class

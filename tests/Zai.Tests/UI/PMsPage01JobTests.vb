@@ -318,6 +318,38 @@ Public Class PMsPage01JobTests
         Assert.Equal("1,200,000", shown)
     End Sub
 
+    ''' <summary>01-38: F9 (出力指示) saves the typed budget, and its print screen prints the budget list (PDF) with it.</summary>
+    <Fact>
+    Public Sub TypedBudgetIsPrintedInTheBudgetList()
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiMsNenkanYosanOutput" Then Return False
+                                    DirectCast(f.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                    BMenuJob.Press(f, 9)
+                                    Return False
+                                End Function)
+        Dim reports As String() = Nothing
+        Try
+            reports = Printed.Reports("ZaiMsYosanOutputEdit", Sub() job.Run("mnuMsNenkanYosanInput", Sub(screen)
+                                                 Dim sheet = DirectCast(screen.Controls.Find("shtYosan", True).Single(), Sheet)
+                                                 Dim view As DataGridView = BMenuJob.GridView(sheet)
+                                                 Dim r As Integer = Enumerable.Range(0, sheet.MaxRows).First(Function(i) sheet(0, i).Text = "511")
+                                                 sheet.ActivePosition = New Position(3, r)
+                                                 sheet.EditState = True
+                                                 view.EditingControl.Text = "1200000"
+                                                 sheet.EditState = False
+                                                 Application.DoEvents()
+                                                 BMenuJob.Press(screen, 9)
+                                             End Sub))
+        Finally
+            Exec("DELETE FROM M_ZaiYosan WHERE JimushoID = '0001' AND NaibuID = 1")
+        End Try
+        Assert.Empty(job.Errors)
+        Dim text As String = Assert.Single(reports)
+        Assert.Contains("予算一覧表", text)
+        Assert.Contains("売上高", text)
+        Assert.Contains("1,200,000", text)
+    End Sub
+
     ''' <summary>01-40: a mark typed into the first box is stored when the screen is confirmed (the client's marks start unnamed).</summary>
     <Fact>
     Public Sub TypedConfirmationMarkIsSaved()
