@@ -185,7 +185,7 @@ Public Class frmZaiMsKakuchoHojoOutput
             For Each itShiyo As ZaiFukaInfoShiyoData.M_ZaiFukaInfoShiyoRow In Me.ZaiFukaInfoShiyo.M_ZaiFukaInfoShiyo
                 '区分名情報の該当情報を取得
                 Dim kbnNameInfos() As ZaiKbnNameInfoData.M_ZaiKbnNameInfoRow = Me.ZaiKbnNameInfo.M_ZaiKbnNameInfo.Select( _
-                    String.Format("KbnNameID = {0} AND KbnNameItemID = {1}", KbnNameIDKus, itShiyo.ChohyoID))
+                    String.Format("KbnNameID = {0} AND KbnNameItemID = '{1}'", KbnNameIDKus, itShiyo.ChohyoID))
 
                 ' A statement with no name row under KbnNameIDKus is left out of the combo
                 ' altogether.

@@ -129,6 +129,56 @@ Public Class CMsHojoKamokuInputTests
         Assert.Equal(shown.Select(Function(t) t.Substring(t.IndexOf(":") + 1).Trim()), onLine)
     End Sub
 
+    ''' <summary>
+    ''' 拡張補助 (the extended sub-account input, with 普通預金 set on the 預貯金 statement in 01-39 付加情報設定, as the test's rows
+    ''' set it): its F9 (出力指示) opens the print screen, whose F9 writes the extended sub-account workbook (Excel) from its
+    ''' template: the 預貯金 sheet with its column captions and the account's line, the other statements' sheets removed.
+    ''' </summary>
+    <Fact>
+    Public Sub ExtendedSubAccountsArePrintedToTheirWorkbook()
+        Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "ReportPrint")
+        IO.Directory.CreateDirectory(dir)
+        Dim before As String() = IO.Directory.GetFiles(dir)
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name = "frmZaiMsKakuchoHojoInput" OrElse f.Name = "frmZaiMsKakuchoHojoOutput" Then BMenuJob.Press(f, 9)
+                                    Return False
+                                End Function)
+        Dim start As Date = Date.Now.AddMinutes(-1)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                Exec(con, "UPDATE M_ZaiBasicInfo SET UchiwakeshoShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1")
+                ' The statements 01-39's 帳表別設定 makes (the combo of the print screen lists them)
+                For Each chohyoID As Integer In {1, 2, 3, 4, 5, 6, 7, 9, 10, 11, 13, 18}
+                    Exec(con, "INSERT INTO M_ZaiFukaInfoShiyo (JimushoID, NaibuID, ChohyoID, MakeKbn, ChohyoKbn) VALUES ('0001', 1, @p0, '1', '1')", chohyoID)
+                Next
+                Exec(con, "INSERT INTO M_ZaiFukaInfoKamokuSettei (JimushoID, NaibuID, ChohyoKbn, ChohyoID, KamokuNaibuID) VALUES ('0001', 1, '1', 1, @p0)", KamokuNaibuID)
+                job.Run("mnuMsHojoKamokuInput", Sub(screen)
+                                                    ChooseAccount(screen)
+                                                    DirectCast(screen.Controls.Find("btnKakuchoHojo", True).Single(), Button).PerformClick()
+                                                    Application.DoEvents()
+                                                End Sub)
+            Finally
+                Exec(con, "DELETE FROM M_ZaiKakuchoKanjoKus WHERE JimushoID = '0001' AND NaibuID = 1")
+                Exec(con, "DELETE FROM M_ZaiKakuchoHojoKus WHERE JimushoID = '0001' AND NaibuID = 1")
+                Exec(con, "DELETE FROM M_ZaiFukaInfoKamokuSettei WHERE JimushoID = '0001' AND NaibuID = 1")
+                Exec(con, "DELETE FROM M_ZaiFukaInfoShiyo WHERE JimushoID = '0001' AND NaibuID = 1")
+                Exec(con, "UPDATE M_ZaiBasicInfo SET UchiwakeshoShiyoKbn = 0 WHERE JimushoID = '0001' AND NaibuID = 1")
+                PutBack(con, start)
+            End Try
+        End Using
+        Assert.Empty(job.Errors)
+        Dim book As String = IO.Directory.GetFiles(dir, "ZaiMsKakuchoHojoOutputEdit-*.xlsx").Except(before).SingleOrDefault()
+        Assert.True(book IsNot Nothing, "no workbook was written: " & String.Join(" | ", job.Messages))
+        Using xls As New ExcelCreator.XlsCreator()
+            xls.ReadBook(book)
+            Assert.Equal(1, xls.SheetCount)
+            Assert.Equal("預貯金等の内訳書", xls.SheetName)
+            Assert.Equal("コード|科目・補助科目名|金融機関名・支店名", xls.Cell("B5").Str & "|" & xls.Cell("D5").Str & "|" & xls.Cell("G5").Str)
+            Assert.Equal("【131|普通預金|】", xls.Cell("B6").Str & "|" & xls.Cell("D6").Str & "|" & xls.Cell("F6").Str)
+        End Using
+    End Sub
+
     ''' <summary>Puts back account 131 (its tax kinds and sub-account settings as seeded), its sub-accounts and the history rows written since start.</summary>
     Private Shared Sub PutBack(ByVal con As SqlConnection, ByVal start As Date)
         Exec(con, "DELETE FROM M_ZaiHojoZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", KamokuNaibuID)
