@@ -77,6 +77,29 @@ Public Class KKsCSVKessanshoJobTests
         Assert.Equal("受取手形 10 002", shown)
     End Sub
 
+    ''' <summary>
+    ''' The mapping screen's F9 (ﾌﾟﾚﾋﾞｭｰ) previews the mapping (as the client takes system 0 for the run): each statement's
+    ''' lines with the e-Tax account each is mapped to (売掛金 to the seeded standard mapping's 10A01030).
+    ''' </summary>
+    <Fact>
+    Public Sub MappingPreviewListsTheLinesWithTheirETaxAccounts()
+        Dim shown As String() = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Prepared(Sub()
+                     Dim taikei As Object = Db.Scalar("SELECT KamokuTaikeiID FROM M_ZaiBasicInfo WHERE JimushoID = '0001' AND NaibuID = 1")
+                     Try
+                         Db.Exec("UPDATE M_ZaiBasicInfo SET KamokuTaikeiID = 0 WHERE JimushoID = '0001' AND NaibuID = 1")
+                         shown = Printed.Reports("ZaiKsCSVKessanshoMappingOutputEdit", Sub() job.Run("mnuKsCSVKessanshoMappingInput", Sub(screen) BMenuJob.Press(screen, 9), behindCheck:=True))
+                     Finally
+                         Db.Exec("UPDATE M_ZaiBasicInfo SET KamokuTaikeiID = @p0 WHERE JimushoID = '0001' AND NaibuID = 1", taikei)
+                     End Try
+                 End Sub)
+        Assert.Empty(job.Errors)
+        Dim text As String = Assert.Single(shown)
+        Assert.Contains("Label lblTitle: CSV形式決算書引用設定", text)
+        Assert.Matches("HyoKbn: 貸借対照表\s+\[[^\]]*\] TextBox KamokuCode: 135\s+\[[^\]]*\] TextBox KamokuName: 売掛金\s+\[[^\]]*\] TextBox InputCode: 10 003\s+\[[^\]]*\] TextBox eTaxKamokuName: 売掛金\s+\[[^\]]*\] TextBox eTaxCode: 10A01030", text)
+    End Sub
+
     ''' <summary>Writes the statement (mnuKsCSVKessanshoOutput), then hands the job and the file's path to the work.</summary>
     Private Shared Function Output(ByVal work As Action(Of BMenuJob, String)) As BMenuJob
         Dim job As New BMenuJob(Function(f) False)
