@@ -8,7 +8,7 @@ Namespace BusinessLogic
 
     ''' <summary>
     ''' The local-benchmark job (mnuKbLocalBenchmark, 055 frmZaiKbLocalBenchmarkOutput): the data F9 makes
-    ''' through 021/026 before it writes the workbook (the workbook's template file stands in no part):
+    ''' through 021/026 before it writes the workbook:
     ''' the client's name and each year's net sales in thousands of yen, read from the seeded net-sales total
     ''' (JunUriage): the year before's as that year's sales and as the current year's previous sales. The
     ''' test lets the seeded sales account total into it and enters one sales voucher of the year before

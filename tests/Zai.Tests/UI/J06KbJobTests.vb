@@ -229,12 +229,13 @@ Public Class J06KbJobTests
 
     ''' <summary>
     ''' 06-45 ローカルベンチマーク: the list offers its report, so F9 asks no report of the user but where to save the book
-    ''' (a path typed into the save dialog); its workbook template stands in no part (README), and the screen says the Excel
-    ''' output failed for want of it instead of writing a book.
+    ''' (a path typed into the save dialog), and writes the book there from its workbook template (the plain one shipped in
+    ''' Crf/Zai/0, README): the client's name beside its caption on the input sheet, the periods' figures under theirs.
     ''' </summary>
     <Fact>
-    Public Sub LocalBenchmarkAsksWhereToSaveAndSaysWhyNoBookIsWritten()
+    Public Sub LocalBenchmarkWritesTheBookWhereTheUserSaysSo()
         Dim book As String = IO.Path.Combine(IO.Path.GetTempPath(), "J06LocalBenchmark.xlsm")
+        If IO.File.Exists(book) Then IO.File.Delete(book)
         Dim listed As String = Nothing
         Dim job As New BMenuJob(Function(f)
                                     If Not FtScreen.IsFileDialog(f) Then Return False
@@ -250,8 +251,19 @@ Public Class J06KbJobTests
         Assert.Equal("1 ZaiKbLocalBenchmarkOutputEdit", listed)
         Assert.DoesNotContain(job.Messages, Function(m) m.Contains("印刷する帳表を指定してください"))
         Assert.Contains(job.Messages, Function(m) m.Contains("Save as type"))
-        Assert.Contains(job.Messages, Function(m) m.Contains("エクセル出力時にエラーが発生しました") AndAlso m.Contains("ZaiKbLocalBenchmarkOutputEdit.exl"))
-        Assert.False(IO.File.Exists(book))
+        Assert.DoesNotContain(job.Messages, Function(m) m.Contains("エクセル出力時にエラーが発生しました"))
+        Assert.True(IO.File.Exists(book), "no book was written: " & String.Join(" | ", job.Messages))
+        Try
+            Using xls As New ExcelCreator.XlsCreator()
+                xls.ReadBook(book)
+                Assert.Equal("【入力】財務分析", xls.SheetName)
+                Assert.Equal("商号|サンプル商事株式会社", xls.Cell("C5").Str & "|" & xls.Cell("D5").Str)
+                Assert.Equal("当期売上高", xls.Cell("C26").Str)
+                Assert.True(xls.Cell("D26").Value IsNot Nothing, "the current period's sales are not written")
+            End Using
+        Finally
+            IO.File.Delete(book)
+        End Try
     End Sub
 
 End Class
