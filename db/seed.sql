@@ -1472,6 +1472,23 @@ INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemNa
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'20', N'1', N'借方のみ', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'20', N'2', N'貸方のみ', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'20', N'3', N'借貸両方', N'zai01', N'2026-04-01');
+-- the ledgers' paper kinds (KbnNameID 21, the 用紙の種類 list of 058 frmZaiFw2SoKanjoMotochoYoshikiSettei, F6 of 02-51..02-53):
+-- codes '0'-'3' as 063 ZaiGtMotochoOutputEdit reads MotoPaperKbn (FreeA4, FormA4, FreeB5, FormB5), named as 038
+-- frmZaiGtMotochoOutput names its report for each (Ａ４白紙, Ａ４定型, Ｂ５白紙, Ｂ５定型)
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'21', N'0', N'Ａ４白紙', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'21', N'1', N'Ａ４定型', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'21', N'2', N'Ｂ５白紙', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'21', N'3', N'Ｂ５定型', N'zai01', N'2026-04-01');
+-- the trial balance's paper kinds (KbnNameID 35, the 用紙の種類 list of 058 frmZaiFw2ShisanhyoYoshikiSettei, F6 of 02-54 / 02-56):
+-- codes '1'-'7' as 038 frmZaiGtShisanhyoOutput.3.vb picks its report group by ShisanhyoPaperKbn, named as the seed names
+-- those groups' reports (M_FwkReportList FormName)
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'35', N'1', N'報告式(白紙)', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'35', N'2', N'勘定式(白紙)', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'35', N'3', N'報告式(A4白紙)', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'35', N'4', N'報告式(フォーム)', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'35', N'5', N'勘定式(フォーム)', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'35', N'6', N'個人(フォーム)', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'35', N'7', N'営業収支表', N'zai01', N'2026-04-01');
 -- the element ranges the consumption-tax account summary reads (028 ZaiShKamokuShukeihyoOutputCreateLogic.GetYosoShikibetsuIDList;
 -- CreateYosoShikibetsuData takes the first row of each): element codes under the roots the seed already names (assets '1',
 -- liabilities '2', revenue '4', expenses '5', manufacturing '6')
@@ -1569,6 +1586,14 @@ SELECT JimushoID, NaibuID, 1, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn,
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT JimushoID, NaibuID, 1, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime
   FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 5 AND HyoKbn <> 3;
+-- the same lines for report 6, the account-style trial balance on blank paper (046 ZaiGtHakushiShisanhyoOutputCreateLogic
+-- reads report 6 for the trial balance's paper kind ShisanhyoPaperKbn '2', 勘定式(白紙)): the lines of report 5 above
+INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+SELECT JimushoID, NaibuID, 6, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime
+  FROM M_ZaiChohyoOrder WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 5;
+INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+SELECT JimushoID, NaibuID, 6, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime
+  FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 5;
 -- the lines of the closing statements (032 ZaiKsCreateChukanKessanBusinessLogic.GetChohyoNumber: report 7 for the seeded
 -- paper kind KessanYoshiShuruiKbn '0'; ZaiKsCreateChukanHikakuBusinessLogic: report 9 for the comparison statements),
 -- tables HyoKbn 1 assets, 2 liabilities, 4 profit and loss, 5 selling and administrative expenses (.5.vb ProcKanjoshiki):

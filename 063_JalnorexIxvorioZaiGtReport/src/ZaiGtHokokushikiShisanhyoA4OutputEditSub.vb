@@ -22,6 +22,9 @@ Public Class ZaiGtHokokushikiShisanhyoA4OutputEditSub
         AddColumn("KashikataHasseiGaku", "貸方", "KashikataHasseiGaku", 1.0!, "#,##0")
         AddColumn("TogetsuZandaka", "当月残高", "TogetsuZandaka", 1.0!, "#,##0")
         AddColumn("Koseihi", "構成比(%)", "Koseihi", 0.65!, "#,##0.0")
+        ' The parent counts this header's lines (its ReportStart reads Sections("ReportHeader")); the headings stand in its
+        ' page header, so the header is empty.
+        Me.Sections.Insert(0, New GrapeCity.ActiveReports.SectionReportModel.ReportHeader() With {.Name = "ReportHeader", .Height = 0!})
     End Sub
 
 End Class

@@ -505,7 +505,7 @@ Partial Public Class CZaiShisanhyoHakushiA4MeisaiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiShisanhyoHakushiA4MeisaiRow(ByVal HyoKbn As Integer, ByVal ZengetsuZandaka As Decimal, ByVal KashikataHasseiGaku As Decimal, ByVal KarikataHasseiGaku As Decimal, ByVal TogetsuZandaka As Decimal, ByVal InyoKamokuNaibuID As Integer, ByVal KamokuCode As Integer, ByVal GyoRenban As Integer, ByVal GyoKbn As Integer, ByVal KasenKbn As String, ByVal AmikakeKbn As String, ByVal MeishoKakkoHidari As String, ByVal MeishoKakkoMigi As String, ByVal Koseihi As Decimal, ByVal KamokuName As String, ByVal HojoName As String) As C_ZaiShisanhyoHakushiA4MeisaiRow
+        Public Overloads Function AddC_ZaiShisanhyoHakushiA4MeisaiRow(ByVal HyoKbn As Integer, ByVal ZengetsuZandaka As Decimal, ByVal KashikataHasseiGaku As Decimal, ByVal KarikataHasseiGaku As Decimal, ByVal TogetsuZandaka As Decimal, ByVal InyoKamokuNaibuID As Integer, ByVal KamokuCode As String, ByVal GyoRenban As Integer, ByVal GyoKbn As Integer, ByVal KasenKbn As String, ByVal AmikakeKbn As String, ByVal MeishoKakkoHidari As String, ByVal MeishoKakkoMigi As String, ByVal Koseihi As Decimal, ByVal KamokuName As String, ByVal HojoName As String) As C_ZaiShisanhyoHakushiA4MeisaiRow
             Dim rowC_ZaiShisanhyoHakushiA4MeisaiRow As C_ZaiShisanhyoHakushiA4MeisaiRow = CType(Me.NewRow,C_ZaiShisanhyoHakushiA4MeisaiRow)
             Dim columnValuesArray() As Object = New Object() {HyoKbn, ZengetsuZandaka, KashikataHasseiGaku, KarikataHasseiGaku, TogetsuZandaka, InyoKamokuNaibuID, KamokuCode, GyoRenban, GyoKbn, KasenKbn, AmikakeKbn, MeishoKakkoHidari, MeishoKakkoMigi, Koseihi, KamokuName, HojoName}
             rowC_ZaiShisanhyoHakushiA4MeisaiRow.ItemArray = columnValuesArray
@@ -563,7 +563,7 @@ Partial Public Class CZaiShisanhyoHakushiA4MeisaiData
             MyBase.Columns.Add(Me.columnTogetsuZandaka)
             Me.columnInyoKamokuNaibuID = New Global.System.Data.DataColumn("InyoKamokuNaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnInyoKamokuNaibuID)
-            Me.columnKamokuCode = New Global.System.Data.DataColumn("KamokuCode", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKamokuCode = New Global.System.Data.DataColumn("KamokuCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamokuCode)
             Me.columnGyoRenban = New Global.System.Data.DataColumn("GyoRenban", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGyoRenban)
@@ -878,10 +878,10 @@ Partial Public Class CZaiShisanhyoHakushiA4MeisaiData
             End Set
         End Property
         
-        Public Property KamokuCode() As Integer
+        Public Property KamokuCode() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiShisanhyoHakushiA4Meisai.KamokuCodeColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiShisanhyoHakushiA4Meisai.KamokuCodeColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiShisanhyoHakushiA4Meisai' にある列 'KamokuCode' の値は DBNull です。", e)
                 End Try

@@ -153,6 +153,90 @@ Public Class J02GtOutputJobTests
         Assert.Contains(amount, result.Text)
     End Sub
 
+    ''' <summary>
+    ''' 02-52 on B5 blank paper without voucher numbers, chosen on its 出力様式 (F6, 用紙の種類 and 伝票番号 出力しない): the
+    ''' ledger prints on its B5 second form, 普通預金's line as on A4. The style is put back at the end.
+    ''' </summary>
+    <Fact>
+    Public Sub LedgerOnB5PaperPrintsTheDebitAccountsBalance()
+        Dim chose As Boolean
+        Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
+        Try
+            result = Print("mnuGtMotochoOutput", "ZaiGtMotochoOutputEdit", "uclFromOutputMonth uclToOutputMonth",
+                           Sub(screen) BMenuJob.Press(screen, 6),
+                           Function(f)
+                               If Not ChoosePaper(f, "cboMotoPaperKbn", "Ｂ５白紙") Then Return False
+                               DirectCast(f.Controls.Find("optMotoDenpyoNumberKbn1", True).Single(), RadioButton).Checked = True
+                               chose = True
+                               BMenuJob.Press(f, 12)
+                               Return True
+                           End Function)
+        Finally
+            Using con As SqlConnection = Connection.Create("Pap05DB")
+                con.Open()
+                Exec(con, "UPDATE M_ZaiOutputStyle SET MotoPaperKbn = N'0', MotoDenpyoNumberKbn = NULL WHERE JimushoID = '0001' AND NaibuID = 1")
+            End Using
+        End Try
+        Assert.True(chose, "出力様式 offered no paper Ｂ５白紙")
+        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
+        Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
+        Assert.Contains("Form ZaiGtMotochoB5OutputEdit2:", result.Text)
+        Assert.Matches(New Regex("KanjoKamokuCode: 131\r?\n(?:(?!===).*\r?\n)*?.*KariKingaku\(\d+\):\s+121,000"), result.Text)
+    End Sub
+
+    ''' <summary>
+    ''' 02-54 on the other papers of its 出力様式 (F6, 用紙の種類): the A4 report-style and the account-style blank trial
+    ''' balance print April's sale; the report-style form of a medical client (business kind 1) prints on its own form,
+    ''' with its heading (its lines, set up per form, are not in the seed).
+    ''' The paper and business kind are put back at the end.
+    ''' </summary>
+    <Theory>
+    <InlineData("報告式(A4白紙)", "0", "ZaiGtHokokushikiShisanhyoA4OutputEditControl", "KamokuName: 売上高", "110,000")>
+    <InlineData("勘定式(白紙)", "0", "ZaiGtKanjoshikiShisanhyoOutputEditControl", "TextBox SubTitle_c1: 資 産 の 部", "TextBox KashiKingaku: 110,000")>
+    <InlineData("報告式(フォーム)", "1", "ZaiGtHokokuShisanhyoFormOutputEditControl", "Form ZaiGtIgyoHojinShisanhyoFormSonOutputEdit:", "KomonsakiName: サンプル商事株式会社")>
+    Public Sub TrialBalanceOnTheChosenPaperPrintsAprilsSale(paper As String, gyoshu As String, reportClass As String, line As String, amount As String)
+        Dim chose As Boolean
+        Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                Exec(con, "UPDATE M_ZaiBasicInfo SET GyoshuKbn = @p0 WHERE JimushoID = '0001' AND NaibuID = 1", gyoshu)
+                result = Print("mnuGtShisanhyoOutput", reportClass, "uclFromOutputMonthID uclToOutputMonthID",
+                               Sub(screen)
+                                   BMenuJob.Press(screen, 6)
+                                   For Each month As String In {"uclFromOutputMonthID", "uclToOutputMonthID"}
+                                       DirectCast(screen.Controls.Find(month, True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                   Next
+                               End Sub,
+                               Function(f)
+                                   If Not ChoosePaper(f, "cboShisanhyoPaperKbn", paper) Then Return False
+                                   chose = True
+                                   BMenuJob.Press(f, 12)
+                                   Return True
+                               End Function)
+            Finally
+                Exec(con, "UPDATE M_ZaiBasicInfo SET GyoshuKbn = N'0' WHERE JimushoID = '0001' AND NaibuID = 1")
+                Exec(con, "UPDATE M_ZaiOutputStyle SET ShisanhyoPaperKbn = N'1' WHERE JimushoID = '0001' AND NaibuID = 1")
+            End Try
+        End Using
+        Assert.True(chose, "出力様式 offered no paper " & paper)
+        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
+        Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
+        Assert.Contains(line, result.Text)
+        Assert.Contains(amount, result.Text)
+    End Sub
+
+    ''' <summary>On a style dialog: chooses the paper of that name in its 用紙の種類 list (False if the dialog has no such list or choice).</summary>
+    Private Shared Function ChoosePaper(dialog As Form, list As String, paper As String) As Boolean
+        Dim found = dialog.Controls.Find(list, True)
+        If found.Length = 0 Then Return False
+        Dim combo As ComboBox = DirectCast(found(0), ComboBox)
+        Dim index As Integer = combo.FindStringExact(paper)
+        If index < 0 Then Return False
+        combo.SelectedIndex = index
+        Return True
+    End Function
+
     ''' <summary>The test's April voucher: 普通預金 110,000 to 売上高 (its 11,000 tax kept in the voucher).</summary>
     Friend Shared Sub InsertVoucher(ByVal con As SqlConnection)
         Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
