@@ -185,6 +185,46 @@ Public Class J02GtOutputJobTests
     End Sub
 
     ''' <summary>
+    ''' 02-53 on B5 blank paper (F6, 用紙の種類 of the style it shares with 02-52): the April voucher posted to a sub-account
+    ''' of 普通預金 (an account that uses sub-accounts) prints the sub-account totals and the sub-ledger on their B5 forms.
+    ''' Sub-account, account and style are put back.
+    ''' </summary>
+    <Fact>
+    Public Sub SubLedgerOnB5PaperPrintsTheSubAccount()
+        Dim chose As Boolean
+        Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                Exec(con, "INSERT INTO M_ZaiHojoKamoku (JimushoID, NaibuID, KamokuNaibuID, HojoCode, HojoNaibuID, HojoName, HyojiName, KazeiKbn, DeleteKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 2, '1', 99, N'J02口座', N'J02口座', 0, 0, 'zai01', '2026-04-01')")
+                Exec(con, "UPDATE M_ZaiKanjoKamoku SET HojoShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 2")
+                result = Print("mnuGtHojoMotochoOutput", "ZaiGtHojoMotochoOutputEditControl", "uclFromOutputMonth uclToOutputMonth",
+                               Sub(screen)
+                                   BMenuJob.Press(screen, 6)
+                                   Exec(con, "UPDATE M_ZaiShiwakeDenpyo SET KariHojoNaibuID = 99 WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber)
+                               End Sub,
+                               Function(f)
+                                   If Not ChoosePaper(f, "cboMotoPaperKbn", "Ｂ５白紙") Then Return False
+                                   chose = True
+                                   BMenuJob.Press(f, 12)
+                                   Return True
+                               End Function)
+            Finally
+                Exec(con, "DELETE FROM M_ZaiHojoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 2 AND HojoNaibuID = 99")
+                Exec(con, "UPDATE M_ZaiKanjoKamoku SET HojoShiyoKbn = 0 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 2")
+                Exec(con, "UPDATE M_ZaiOutputStyle SET MotoPaperKbn = N'0' WHERE JimushoID = '0001' AND NaibuID = 1")
+            End Try
+        End Using
+        Assert.True(chose, "出力様式 offered no paper Ｂ５白紙")
+        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
+        Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
+        Assert.Contains("Form ZaiGtHojoMotochoGokeiB5FormOutputEdit2:", result.Text)
+        Assert.Contains("Form ZaiGtMotochoB5OutputEdit2:", result.Text)
+        Assert.Contains("J02口座", result.Text)
+        Assert.Contains("121,000", result.Text)
+    End Sub
+
+    ''' <summary>
     ''' 02-54 on the other papers of its 出力様式 (F6, 用紙の種類): the A4 report-style and the account-style blank trial
     ''' balance print April's sale; the report-style form of a medical client (business kind 1) prints on its own form,
     ''' with its heading (its lines, set up per form, are not in the seed).
