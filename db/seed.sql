@@ -1396,7 +1396,10 @@ INSERT INTO M_ZaiMenuBarControl (JimushoID, MenuID, MenuName, MenuFlg1, MenuFlg2
 -- sets up, one line per seeded account in code order (the compound-entry account 999 holds no balance of its own), the
 -- assets table closed by the line of the assets total (GyoKbn '2', total 資産), and in
 -- the liabilities table the line of the liabilities total (GyoKbn '2', total 負債, element id Fusai): the logic marks the
--- lines of that table before it as liabilities and after it as net assets (.6.vb MakeMeisaiData)
+-- lines of that table before it as liabilities and after it as net assets (.6.vb MakeMeisaiData), there the lines of the
+-- net assets total 純資産 and of 負債純資産, and in the profit-and-loss table the lines of the profit totals the seeded
+-- accounts total into (売上総利益 after the cost accounts, 営業損益 after 支払手数料, 経常損益, 当期純損益); the total lines'
+-- debits and credits as the accounts' (HasseiHyogenKbn '1')
 INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT K.JimushoID, K.NaibuID, 5, CASE WHEN K.KamokuCode < 300 THEN 1 WHEN K.KamokuCode < 500 THEN 2 ELSE 3 END, K.KamokuCode, 0, N'0', N'P', N'0', N'0', N'0', N'1', N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01'
   FROM M_ZaiKanjoKamoku AS K WHERE K.JimushoID = N'0001' AND K.NaibuID = 1 AND K.KamokuCode <> 999;
@@ -1404,11 +1407,17 @@ INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Gyo
 SELECT K.JimushoID, K.NaibuID, 5, CASE WHEN K.KamokuCode < 300 THEN 1 WHEN K.KamokuCode < 500 THEN 2 ELSE 3 END, K.KamokuCode, N'1', N'0', K.KamokuNaibuID, K.KamokuCode, K.KamokuCodeChar, 1, N'zai01', N'2026-04-01'
   FROM M_ZaiKanjoKamoku AS K WHERE K.JimushoID = N'0001' AND K.NaibuID = 1 AND K.KamokuCode <> 999;
 INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
-SELECT G.JimushoID, G.NaibuID, 5, CASE G.GokeiNaibuID WHEN 12 THEN 1 ELSE 2 END, CASE G.GokeiNaibuID WHEN 12 THEN 300 ELSE 400 END, 0, N'0', N'P', N'0', N'0', N'0', N'0', N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01'
-  FROM M_ZaiGokeiKamoku AS G WHERE G.JimushoID = N'0001' AND G.NaibuID = 1 AND G.GokeiNaibuID IN (12, 18);
+SELECT G.JimushoID, G.NaibuID, 5, L.HyoKbn, L.Renban, 0, N'0', N'P', N'0', N'0', N'0', N'1', N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01'
+  FROM M_ZaiGokeiKamoku AS G
+ INNER JOIN (SELECT 12 AS GokeiNaibuID, 1 AS HyoKbn, 300 AS Renban UNION ALL SELECT 18, 2, 400 UNION ALL SELECT 26, 2, 450 UNION ALL SELECT 19, 2, 490
+             UNION ALL SELECT 25, 3, 700 UNION ALL SELECT 27, 3, 800 UNION ALL SELECT 28, 3, 850 UNION ALL SELECT 29, 3, 900) AS L ON L.GokeiNaibuID = G.GokeiNaibuID
+ WHERE G.JimushoID = N'0001' AND G.NaibuID = 1;
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
-SELECT G.JimushoID, G.NaibuID, 5, CASE G.GokeiNaibuID WHEN 12 THEN 1 ELSE 2 END, CASE G.GokeiNaibuID WHEN 12 THEN 300 ELSE 400 END, N'1', N'1', G.GokeiNaibuID, G.GokeiCode, G.GokeiCodeChar, 1, N'zai01', N'2026-04-01'
-  FROM M_ZaiGokeiKamoku AS G WHERE G.JimushoID = N'0001' AND G.NaibuID = 1 AND G.GokeiNaibuID IN (12, 18);
+SELECT G.JimushoID, G.NaibuID, 5, L.HyoKbn, L.Renban, N'1', N'1', G.GokeiNaibuID, G.GokeiCode, G.GokeiCodeChar, 1, N'zai01', N'2026-04-01'
+  FROM M_ZaiGokeiKamoku AS G
+ INNER JOIN (SELECT 12 AS GokeiNaibuID, 1 AS HyoKbn, 300 AS Renban UNION ALL SELECT 18, 2, 400 UNION ALL SELECT 26, 2, 450 UNION ALL SELECT 19, 2, 490
+             UNION ALL SELECT 25, 3, 700 UNION ALL SELECT 27, 3, 800 UNION ALL SELECT 28, 3, 850 UNION ALL SELECT 29, 3, 900) AS L ON L.GokeiNaibuID = G.GokeiNaibuID
+ WHERE G.JimushoID = N'0001' AND G.NaibuID = 1;
 -- the lines of the account list (report number 0, which 024 ZaiFw2VChohyoOrderExDac.SelectInfoFw2VChohyoOrderEx reads for
 -- 01-32's print screen): one line per seeded account in code order, in the tables of report 5 above
 INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
@@ -1562,13 +1571,13 @@ INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, 
 -- the same lines for report 1, the statements of the month-by-month and two-period outputs (046 ZaiGtRengetsuTaishaku /
 -- RengetsuSonneki / NikiHikakuShisanhyo OutputCreateLogic read report 1), but the balance-sheet tables only: its
 -- profit-and-loss table 3 holds the breakdown lines above (a second line of an account would merge into one of twice
--- its amount)
+-- its amount), and the profit totals' lines of report 5 after them
 INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT JimushoID, NaibuID, 1, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime
-  FROM M_ZaiChohyoOrder WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 5 AND HyoKbn <> 3;
+  FROM M_ZaiChohyoOrder WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 5 AND (HyoKbn <> 3 OR Renban IN (700, 800, 850, 900));
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT JimushoID, NaibuID, 1, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime
-  FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 5 AND HyoKbn <> 3;
+  FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 5 AND (HyoKbn <> 3 OR GyoRenban IN (700, 800, 850, 900));
 -- the lines of the closing statements (032 ZaiKsCreateChukanKessanBusinessLogic.GetChohyoNumber: report 7 for the seeded
 -- paper kind KessanYoshiShuruiKbn '0'; ZaiKsCreateChukanHikakuBusinessLogic: report 9 for the comparison statements),
 -- tables HyoKbn 1 assets, 2 liabilities, 4 profit and loss, 5 selling and administrative expenses (.5.vb ProcKanjoshiki):
@@ -1595,19 +1604,37 @@ SELECT N'0001', 1, C.ChohyoNumber, L.HyoKbn, L.Renban, N'1', N'0', K.KamokuNaibu
   FROM (SELECT 1 AS HyoKbn, 298 AS Renban UNION ALL SELECT 1, 299 UNION ALL SELECT 2, 497 UNION ALL SELECT 2, 498 UNION ALL SELECT 2, 499) AS L
  CROSS JOIN (SELECT 7 AS ChohyoNumber UNION ALL SELECT 9) AS C
  INNER JOIN M_ZaiKanjoKamoku AS K ON K.JimushoID = N'0001' AND K.NaibuID = 1 AND K.KamokuCode = 999;
+-- their profit lines (GyoKbn '2', in the left column as the accounts'): in the profit-and-loss table after the cost
+-- accounts the profit totals the seeded accounts total into, 販売費及び一般管理費 (its breakdown is table 5) between
+-- 売上総利益 and 営業損益
+INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+SELECT G.JimushoID, G.NaibuID, C.ChohyoNumber, L.HyoKbn, L.Renban, 0, N'0', N'P', N'0', N'0', N'0', N'0', N'0', N'0', 1, N'L', 0, 0, 0, 1, N'zai01', N'2026-04-01'
+  FROM M_ZaiGokeiKamoku AS G
+ INNER JOIN (SELECT 25 AS GokeiNaibuID, 4 AS HyoKbn, 690 AS Renban UNION ALL SELECT 24, 4, 691 UNION ALL SELECT 27, 4, 692 UNION ALL SELECT 28, 4, 693
+             UNION ALL SELECT 29, 4, 694) AS L ON L.GokeiNaibuID = G.GokeiNaibuID
+ CROSS JOIN (SELECT 7 AS ChohyoNumber UNION ALL SELECT 9) AS C
+ WHERE G.JimushoID = N'0001' AND G.NaibuID = 1;
+INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+SELECT G.JimushoID, G.NaibuID, C.ChohyoNumber, L.HyoKbn, L.Renban, N'1', N'1', G.GokeiNaibuID, G.GokeiCode, G.GokeiCodeChar, 1, N'zai01', N'2026-04-01'
+  FROM M_ZaiGokeiKamoku AS G
+ INNER JOIN (SELECT 25 AS GokeiNaibuID, 4 AS HyoKbn, 690 AS Renban UNION ALL SELECT 24, 4, 691 UNION ALL SELECT 27, 4, 692 UNION ALL SELECT 28, 4, 693
+             UNION ALL SELECT 29, 4, 694) AS L ON L.GokeiNaibuID = G.GokeiNaibuID
+ CROSS JOIN (SELECT 7 AS ChohyoNumber UNION ALL SELECT 9) AS C
+ WHERE G.JimushoID = N'0001' AND G.NaibuID = 1;
 -- the range of the fixed-asset accounts whose deductions the statements clear (ProcGassan, .5.vb: it reads the accounts under
 -- the element RangeKoteishisanKashidaore, and a range with no account is Nothing): the tangible fixed assets' head 12
 -- (RangeYukeiKoteiShisan above)
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeKoteishisanKashidaore', N'12', N'0', N'zai01', N'2026-04-01');
 -- the lines of the closing statements in report form (report number 8, which 032 ZaiKsCreateChukanKessanBusinessLogic
 -- reads for paper kinds "2"/"3", and always for the XBRL and CSV statements: tables HyoKbn 1-3 balance sheet, 4 income
--- statement): the lines of report 5 above, its profit-and-loss table as table 4
+-- statement): the lines of report 5 above, its profit-and-loss table as table 4, but its net-assets and profit lines
+-- (the CSV statement refuses a line no e-Tax account is mapped to)
 INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT JimushoID, NaibuID, 8, CASE HyoKbn WHEN 3 THEN 4 ELSE HyoKbn END, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime
-  FROM M_ZaiChohyoOrder WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 5;
+  FROM M_ZaiChohyoOrder WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 5 AND Renban NOT IN (450, 490, 700, 800, 850, 900);
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT JimushoID, NaibuID, 8, CASE HyoKbn WHEN 3 THEN 4 ELSE HyoKbn END, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime
-  FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 5;
+  FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 5 AND GyoRenban NOT IN (450, 490, 700, 800, 850, 900);
 -- The tables of reports 1 and 5 (M_ZaiChohyoHyoKbn), the tabs of their 設定 screen in 13-61 (019 frmZaiSpChohyobetsuSettei
 -- InitHyoKbnTabSettei: one tab per table, "HyoKbn.HyoKbnName", keyed by its position, so the tables run from 1): the three
 -- tables their lines above fill, named as the trial balance titles them (063 ZaiGtHokokushikiShisanhyoA4OutputEdit)

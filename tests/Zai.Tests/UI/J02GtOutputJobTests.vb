@@ -80,6 +80,11 @@ Public Class J02GtOutputJobTests
         ' The voucher's tax on 仮受消費税's credit side.
         Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: 仮受消費税\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox KashikataHasseiGaku: 11,000"), result.Text)
         Assert.Contains("Koseihi: 100.0", result.Text)
+        ' Its total lines: the assets total's debit side, the net assets and 負債純資産 (the sheet balances), the profit.
+        For Each total As String In {"資産\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox KarikataHasseiGaku: 121,000", "純資産\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 110,000",
+                                     "負債純資産\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 121,000", "当期純損益\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 110,000"}
+            Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: " & total), result.Text)
+        Next
     End Sub
 
     <Fact>
@@ -144,13 +149,15 @@ Public Class J02GtOutputJobTests
     End Sub
 
     <Theory>
-    <InlineData("mnuGtRengetsuTaishakuOutput", "ZaiGtRengetsuTaishakuOutputEditControl", "121,000")>
-    <InlineData("mnuGtRengetsuSonnekiOutput", "ZaiGtRengetsuSonnekiOutputEditControl", "110,000")>
-    Public Sub ComparisonAndMonthlyStatementsPrintAprilsAmounts(menuID As String, reportClass As String, amount As String)
+    <InlineData("mnuGtRengetsuTaishakuOutput", "ZaiGtRengetsuTaishakuOutputEditControl", "121,000", "KamokuName: 負債純資産\r?\n(?:.*\r?\n)*?.* Zandaka1: 121,000")>
+    <InlineData("mnuGtRengetsuSonnekiOutput", "ZaiGtRengetsuSonnekiOutputEditControl", "110,000", "GokeiName: 当期純損益\r?\n(?:.*\r?\n)*?.* Kingaku1: 110,000")>
+    Public Sub ComparisonAndMonthlyStatementsPrintAprilsAmounts(menuID As String, reportClass As String, amount As String, total As String)
         Dim result = Print(menuID, reportClass, "uclFromOutputMonth uclToOutputMonth")
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
         Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
         Assert.Contains(amount, result.Text)
+        ' The statement's last total line (負債純資産, 当期純損益) with the voucher's amount.
+        Assert.Matches(New Regex(total), result.Text)
     End Sub
 
     ''' <summary>The test's April voucher: 普通預金 110,000 to 売上高 (its 11,000 tax kept in the voucher).</summary>

@@ -76,6 +76,9 @@ Public Class M2KsKessanshoJobTests
         Assert.Matches(New Regex(" KamokuName1: 仮\s+払\s+消\s+費\s+税\r?\n(?:.*\r?\n)*?.* Kingaku: 8,000\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" KamokuName1: 買\s+掛\s+金\r?\n(?:.*\r?\n)*?.* Kingaku: 5,000\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" KamokuNameL1: 売\s+上\s+高\r?\n(?:.*\r?\n)*?.* KingakuL: 110,000\r?$", RegexOptions.Multiline), text)
+        ' The income statement's profit lines.
+        Assert.Matches(New Regex(" KamokuNameL1: 営\s+業\s+損\s+益\r?\n(?:.*\r?\n)*?.* KingakuL: 110,000\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" KamokuNameL1: 当\s+期\s+純\s+損\s+益\r?\n(?:.*\r?\n)*?.* KingakuL: 110,000\r?$", RegexOptions.Multiline), text)
     End Sub
 
     ''' <summary>
