@@ -360,9 +360,11 @@ UPDATE M_ZaiOutputStyle SET YosanKanriHyoKessanShiwakeKbn = 0, YosanKanriHyoTann
 -- refused NULL with 予約印刷時の金額単位にエラーデータがあります。; no output reads the unit)
 UPDATE M_ZaiOutputStyle SET BSPLKoseiTanniKbn = N'0' WHERE JimushoID = N'0001' AND NaibuID = 1;
 
--- the client's closing statement (M_ZaiKessansho), as client creation makes it with nothing entered; 006 frmZaiKsInput
--- writes its output settings into this row at Load;
-INSERT INTO M_ZaiKessansho (JimushoID, NaibuID, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'zai01', N'2026-04-01');
+-- the client's closing statement (M_ZaiKessansho), as client creation makes it with nothing entered but the statements'
+-- titles the cover prints (those 006 frmZaiKsHyoshi.CreateKessanshoInitialData gives a client without the row); 006
+-- frmZaiKsInput writes its output settings into this row at Load;
+INSERT INTO M_ZaiKessansho (JimushoID, NaibuID, HyodaiKessan, HyodaiChukan, HyodaiShihanki1, HyodaiShihanki2, HyodaiShihanki3, HyodaiShihanki4, HyodaiHikakuKessan, HyodaiHikakuChukan, HyodaiHikakuShihanki1, HyodaiHikakuShihanki2, HyodaiHikakuShihanki3, HyodaiHikakuShihanki4, LastUpdateUserID, LastUpdateTime)
+  VALUES (N'0001', 1, N'決算報告書', N'中間決算報告書', N'第１四半期決算報告書', N'第２四半期決算報告書', N'第３四半期決算報告書', N'第４四半期決算報告書', N'比較決算報告書', N'中間比較決算報告書', N'第１四半期比較決算報告書', N'第２四半期比較決算報告書', N'第３四半期比較決算報告書', N'第４四半期比較決算報告書', N'zai01', N'2026-04-01');
 -- and its 23 equity lines (M_ZaiKessanshoKabunushi, Renban 1-23, nothing entered; Load totals rows 2-21 into row 22)
 INSERT INTO M_ZaiKessanshoKabunushi (JimushoID, NaibuID, Renban, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 1, N'zai01', N'2026-04-01'), (N'0001', 1, 2, N'zai01', N'2026-04-01'), (N'0001', 1, 3, N'zai01', N'2026-04-01'), (N'0001', 1, 4, N'zai01', N'2026-04-01'), (N'0001', 1, 5, N'zai01', N'2026-04-01'), (N'0001', 1, 6, N'zai01', N'2026-04-01'), (N'0001', 1, 7, N'zai01', N'2026-04-01'), (N'0001', 1, 8, N'zai01', N'2026-04-01'), (N'0001', 1, 9, N'zai01', N'2026-04-01'), (N'0001', 1, 10, N'zai01', N'2026-04-01'), (N'0001', 1, 11, N'zai01', N'2026-04-01'), (N'0001', 1, 12, N'zai01', N'2026-04-01'), (N'0001', 1, 13, N'zai01', N'2026-04-01'), (N'0001', 1, 14, N'zai01', N'2026-04-01'), (N'0001', 1, 15, N'zai01', N'2026-04-01'), (N'0001', 1, 16, N'zai01', N'2026-04-01'), (N'0001', 1, 17, N'zai01', N'2026-04-01'), (N'0001', 1, 18, N'zai01', N'2026-04-01'), (N'0001', 1, 19, N'zai01', N'2026-04-01'), (N'0001', 1, 20, N'zai01', N'2026-04-01'), (N'0001', 1, 21, N'zai01', N'2026-04-01'), (N'0001', 1, 22, N'zai01', N'2026-04-01'), (N'0001', 1, 23, N'zai01', N'2026-04-01');
 -- the names of the lines the equity page names (006 frmZaiKsKabunushiShihon: row 0 the opening balance it adds the

@@ -71,6 +71,8 @@ Public Class M2KsKessanshoJobTests
         Assert.True(printed.Length = 1, "F9 printed " & printed.Length & " files; messages: " & String.Join(" | ", job.Messages))
         Dim text As String = File.ReadAllText(printed(0))
         Assert.Contains("TextBox YakuinText1", text)
+        ' The cover's title.
+        Assert.Matches(New Regex(" Title: 決\s+算\s+報\s+告\s+書\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" KomonsakiName1: サンプル商事株式会社\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" KamokuName1: 普\s+通\s+預\s+金\r?\n(?:.*\r?\n)*?.* Kingaku: 121,000\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" KamokuName1: 仮\s+払\s+消\s+費\s+税\r?\n(?:.*\r?\n)*?.* Kingaku: 8,000\r?$", RegexOptions.Multiline), text)
