@@ -1573,13 +1573,14 @@ INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, 
 -- the same lines for report 1, the statements of the month-by-month and two-period outputs (046 ZaiGtRengetsuTaishaku /
 -- RengetsuSonneki / NikiHikakuShisanhyo OutputCreateLogic read report 1), but the balance-sheet tables only: its
 -- profit-and-loss table 3 holds the breakdown lines above (a second line of an account would merge into one of twice
--- its amount), and the profit totals' lines of report 5 after them
+-- its amount; its profit totals would give 06-52's chart (075 ZaiKbGyosekiSuiiOutputEdit, five items) more lines than
+-- its report holds)
 INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT JimushoID, NaibuID, 1, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime
-  FROM M_ZaiChohyoOrder WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 5 AND (HyoKbn <> 3 OR Renban IN (700, 800, 850, 900));
+  FROM M_ZaiChohyoOrder WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 5 AND HyoKbn <> 3;
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT JimushoID, NaibuID, 1, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime
-  FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 5 AND (HyoKbn <> 3 OR GyoRenban IN (700, 800, 850, 900));
+  FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 5 AND HyoKbn <> 3;
 -- the lines of the closing statements (032 ZaiKsCreateChukanKessanBusinessLogic.GetChohyoNumber: report 7 for the seeded
 -- paper kind KessanYoshiShuruiKbn '0'; ZaiKsCreateChukanHikakuBusinessLogic: report 9 for the comparison statements),
 -- tables HyoKbn 1 assets, 2 liabilities, 4 profit and loss, 5 selling and administrative expenses (.5.vb ProcKanjoshiki):

@@ -13,13 +13,13 @@ Public Class Kb2GraphJobTests
     <Theory>
     <InlineData("mnuKb2HikakuSonnekiBunkiten", "ZaiKbHikakuSonnekiBunkitenOutputEdit")>
     <InlineData("mnuKb2GyosekiSuii", "ZaiKbGyosekiSuiiOutputEdit")>
-    <InlineData("mnuKb2BsPlKosei", "ZaiKbBsPlKoseiOutputEdit")>
+    <InlineData("mnuKb2BsPlKosei", "ZaiKbBsPlKoseiOutputEdit", "BsHyojiName#\d+: 純資産")>
     <InlineData("mnuKb2SankiHikakuBsKosei", "ZaiKbSankiHikakuBsKoseiOutputEdit")>
     <InlineData("mnuKb2SankiHikakuPlKosei", "ZaiKbSankiHikakuPlKoseiOutputEdit")>
     <InlineData("mnuKb2ZChart", "ZaiKbZChartOutputEdit")>
     <InlineData("mnuKb2SankiTsukibetsu", "ZaiKbSankiTsukibetsuOutputEdit")>
     <InlineData("mnuKb2GokiUriageRiekiKankei", "ZaiKbGokiUriageRiekiKankeiOutputEdit")>
-    Public Sub F9DrawsTheMonthsChartAndF10PrintsIt(menuID As String, editName As String)
+    Public Sub F9DrawsTheMonthsChartAndF10PrintsIt(menuID As String, editName As String, Optional line As String = Nothing)
         Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
         Directory.CreateDirectory(dir)
         Dim before As String() = Directory.GetFiles(dir, editName & "-*")
@@ -49,6 +49,8 @@ Public Class Kb2GraphJobTests
         Dim text As String = File.ReadAllText(Directory.GetFiles(dir, editName & "-*").Except(before).Single())
         Assert.Matches("Image0\d: \S", text)
         Assert.Contains("110,000", text)
+        ' A line the chart must show (the BS/PL chart: the net assets of the two-period balance sheet).
+        If line IsNot Nothing Then Assert.Matches(line, text)
     End Sub
 
     ''' <summary>The screen's charts</summary>
