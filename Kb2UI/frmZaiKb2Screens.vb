@@ -192,8 +192,8 @@ Public Class frmZaiKb2SankiHikakuPlKosei
         d.Header = New CZaiKb2SankiHikakuPlKoseiHeaderData()
         d.Data = New CZaiKb2SankiHikakuPlKoseiData()
         Dim header = d.Header.C_ZaiKb2SankiHikakuPlKoseiHeader.NewC_ZaiKb2SankiHikakuPlKoseiHeaderRow()
-        header.HyojiJigyoNendoFrom = Me.UserContext.Komonsaki.FromJigyoNendo.Year
-        header.HyojiJigyoNendoTo = Me.UserContext.Komonsaki.ToJigyoNendo.Year
+        header.HyojiJigyoNendoFrom = CInt(Me.UserContext.Komonsaki.FromJigyoNendo.ToString("yyyyMMdd"))
+        header.HyojiJigyoNendoTo = CInt(Me.UserContext.Komonsaki.ToJigyoNendo.ToString("yyyyMMdd"))
         header.HyojiHeaderZenzenki = "前々期"
         header.HyojiHeaderZenki = "前期"
         header.HyojiHeaderToki = "当期"
@@ -238,8 +238,8 @@ Public Class frmZaiKb2GokiUriageRiekiKankei
         d.Header = New CZaiKb2GokiUriageRiekiKankeiHeaderData()
         d.Data = New CZaiKb2GokiUriageRiekiKankeiData()
         Dim header = d.Header.C_ZaiKb2GokiUriageRiekiKankeiHeader.NewC_ZaiKb2GokiUriageRiekiKankeiHeaderRow()
-        header.HyojiJigyoNendoFrom = Me.UserContext.Komonsaki.FromJigyoNendo.Year
-        header.HyojiJigyoNendoTo = Me.UserContext.Komonsaki.ToJigyoNendo.Year
+        header.HyojiJigyoNendoFrom = CInt(Me.UserContext.Komonsaki.FromJigyoNendo.ToString("yyyyMMdd"))
+        header.HyojiJigyoNendoTo = CInt(Me.UserContext.Komonsaki.ToJigyoNendo.ToString("yyyyMMdd"))
         header.HyojiHeaderYonkiMae = "４期前"
         header.HyojiHeaderSankiMae = "３期前"
         header.HyojiHeaderZenzenki = "前々期"
@@ -288,8 +288,8 @@ Public Class frmZaiKb2GyosekiSuii
         d.RuikeiData = New CZaiKb2GyosekiSuiiData()
         d.TsukisuData = New Jalnorex.Ixvorio.Zai.Fw.UI.ServiceGateway.ZaiFwTsukisuCalcLogicGW().GetTsukiInfo(Me.UserContext, 1)
         Dim header As DataRow = d.Header.Tables(0).NewRow()
-        header("HyojiJigyoNendoFrom") = Me.UserContext.Komonsaki.FromJigyoNendo.Year
-        header("HyojiJigyoNendoTo") = Me.UserContext.Komonsaki.ToJigyoNendo.Year
+        header("HyojiJigyoNendoFrom") = CInt(Me.UserContext.Komonsaki.FromJigyoNendo.ToString("yyyyMMdd"))
+        header("HyojiJigyoNendoTo") = CInt(Me.UserContext.Komonsaki.ToJigyoNendo.ToString("yyyyMMdd"))
         Dim months As Integer() = CalendarMonths()
         For m As Integer = 1 To 12
             header("Tsuki" & m) = months(m - 1)
@@ -347,8 +347,8 @@ Public Class frmZaiKb2ZChart
         d.Data = New CZaiKb2ZChartData()
         d.TsukisuData = New Jalnorex.Ixvorio.Zai.Fw.UI.ServiceGateway.ZaiFwTsukisuCalcLogicGW().GetTsukiInfo(Me.UserContext, 1)
         Dim header As DataRow = d.Header.Tables(0).NewRow()
-        header("HyojiJigyoNendoFrom") = Me.UserContext.Komonsaki.FromJigyoNendo.Year
-        header("HyojiJigyoNendoTo") = Me.UserContext.Komonsaki.ToJigyoNendo.Year
+        header("HyojiJigyoNendoFrom") = CInt(Me.UserContext.Komonsaki.FromJigyoNendo.ToString("yyyyMMdd"))
+        header("HyojiJigyoNendoTo") = CInt(Me.UserContext.Komonsaki.ToJigyoNendo.ToString("yyyyMMdd"))
         Dim calendar As Integer() = CalendarMonths()
         For m As Integer = 1 To 12
             header("Tsuki" & m) = calendar(m - 1)

@@ -12,14 +12,14 @@ Public Class Kb2GraphJobTests
 
     <Theory>
     <InlineData("mnuKb2HikakuSonnekiBunkiten", "ZaiKbHikakuSonnekiBunkitenOutputEdit")>
-    <InlineData("mnuKb2GyosekiSuii", "ZaiKbGyosekiSuiiOutputEdit")>
+    <InlineData("mnuKb2GyosekiSuii", "ZaiKbGyosekiSuiiOutputEdit", True)>
     <InlineData("mnuKb2BsPlKosei", "ZaiKbBsPlKoseiOutputEdit")>
     <InlineData("mnuKb2SankiHikakuBsKosei", "ZaiKbSankiHikakuBsKoseiOutputEdit")>
-    <InlineData("mnuKb2SankiHikakuPlKosei", "ZaiKbSankiHikakuPlKoseiOutputEdit")>
-    <InlineData("mnuKb2ZChart", "ZaiKbZChartOutputEdit")>
+    <InlineData("mnuKb2SankiHikakuPlKosei", "ZaiKbSankiHikakuPlKoseiOutputEdit", True)>
+    <InlineData("mnuKb2ZChart", "ZaiKbZChartOutputEdit", True)>
     <InlineData("mnuKb2SankiTsukibetsu", "ZaiKbSankiTsukibetsuOutputEdit")>
-    <InlineData("mnuKb2GokiUriageRiekiKankei", "ZaiKbGokiUriageRiekiKankeiOutputEdit")>
-    Public Sub F9DrawsTheMonthsChartAndF10PrintsIt(menuID As String, editName As String)
+    <InlineData("mnuKb2GokiUriageRiekiKankei", "ZaiKbGokiUriageRiekiKankeiOutputEdit", True)>
+    Public Sub F9DrawsTheMonthsChartAndF10PrintsIt(menuID As String, editName As String, Optional period As Boolean = False)
         Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
         Directory.CreateDirectory(dir)
         Dim before As String() = Directory.GetFiles(dir, editName & "-*")
@@ -49,6 +49,8 @@ Public Class Kb2GraphJobTests
         Dim text As String = File.ReadAllText(Directory.GetFiles(dir, editName & "-*").Except(before).Single())
         Assert.Matches("Image0\d: \S", text)
         Assert.Contains("110,000", text)
+        ' A report whose header gives the period: the fiscal year's first and last day (4/1 to 3/31).
+        If period Then Assert.Matches("FromJigyoNendoMM: 4\r?\n(?:.*\r?\n)*?.*FromJigyoNendoDD: 1\r?\n(?:.*\r?\n)*?.*ToJigyoNendoMM: 3\r?\n(?:.*\r?\n)*?.*ToJigyoNendoDD: 31", text)
     End Sub
 
     ''' <summary>The screen's charts</summary>
