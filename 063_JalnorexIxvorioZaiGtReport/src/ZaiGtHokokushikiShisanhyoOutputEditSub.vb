@@ -25,4 +25,22 @@ Public Class ZaiGtHokokushikiShisanhyoOutputEditSub
         AddGroupTitle("TitleName")
     End Sub
 
+    ''' <summary>
+    ''' 精算表（ヘッダの帳票区分 1）: ロジック(046)は期間の残高を前月残高の項目に入れ、借方・貸方・当月残高を 0 にする。
+    ''' その残高を「残高」の見出しの下に出し、0 のままの列は出さない。
+    ''' </summary>
+    Private Sub ZaiGtHokokushikiShisanhyoOutputEditSub_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+        Dim edit As ZaiGtHokokushikiShisanhyoOutputEdit = TryCast(If(Me.ParentReport Is Nothing, Nothing, Me.ParentReport.ParentReport), ZaiGtHokokushikiShisanhyoOutputEdit)
+        If edit Is Nothing OrElse edit.shisanhyoHakushiHeaderRow.ChohyoKbn <> 1 Then Return
+        For Each section As GrapeCity.ActiveReports.SectionReportModel.Section In Me.Sections
+            For Each ctrl As GrapeCity.ActiveReports.SectionReportModel.ARControl In section.Controls
+                If ctrl.Name = "lblZengetsuZandaka" Then
+                    DirectCast(ctrl, GrapeCity.ActiveReports.SectionReportModel.Label).Text = "残高"
+                ElseIf {"KarikataHasseiGaku", "KashikataHasseiGaku", "TogetsuZandaka"}.Contains(ctrl.Name.Replace("lbl", "")) Then
+                    ctrl.Visible = False
+                End If
+            Next
+        Next
+    End Sub
+
 End Class

@@ -92,7 +92,11 @@ Public Class J02GtOutputJobTests
         Assert.Contains("110,000", result.Text)
         ' Each table's column headings, under its title and above its first account.
         Assert.Matches(New Regex("\] TextBox txtTitleName: 損 益 計 算 書\r?\n(?:.*\r?\n)*?.* x=\s*([\d.]+) [^\]]*\] Label lblKamokuCode: コード\r?\n(?:.*\r?\n)*?.* x=\s*\1 [^\]]*\] TextBox KamokuCode: 511\r?\n"), result.Text)
-        Assert.Contains("Label lblTogetsuZandaka: 当月残高", result.Text)
+        ' The worksheet's one amount, each account's balance (046 fills it alone), under its own heading; no columns of zeros.
+        Assert.Contains("Label lblZengetsuZandaka: 残高", result.Text)
+        Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: 売上高\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox ZengetsuZandaka: 110,000"), result.Text)
+        Assert.DoesNotContain("TogetsuZandaka", result.Text)
+        Assert.DoesNotContain("HasseiGaku", result.Text)
     End Sub
 
     ''' <summary>
