@@ -27,18 +27,31 @@ Public Class ZaiKsGokiTaihiSonnekiOutputEdit
         Next
         AddColumn("ZenkiZogenKingaku", "前期増減", "ZenkiZogenKingaku", 0.95!, "#,##0")
         AddColumn("ZenkiZogenHiritsu", "前年比(%)", "ZenkiZogenHiritsu", 0.5!, "#,##0.0")
+        ' 月の範囲ではロジック(032)が月ごとにヘッダを1行と明細(Tsukisu)を作る：月ごとにページを改め、その月の期間を出す
+        Dim tsukiHeader As New GrapeCity.ActiveReports.SectionReportModel.GroupHeader() With {.Name = "GroupHeaderTsukiKikan", .DataField = "TsukiKikan", .Height = 0.2!, .NewPage = GrapeCity.ActiveReports.SectionReportModel.NewPage.Before}
+        tsukiHeader.Controls.Add(New GrapeCity.ActiveReports.SectionReportModel.TextBox() With {.Name = "txtTsukiKikan", .DataField = "TsukiKikan", .Width = Me.PrintWidth, .Height = 0.2!})
+        Me.Sections.Insert(Me.Sections.IndexOf(Me.Detail), tsukiHeader)
     End Sub
 
     Private Sub ZaiKsGokiTaihiSonnekiOutputEdit_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim customInfo As ZaiKsGokiTaihiOutputResultData = CType(Me.OutputInfo.Customize, ZaiKsGokiTaihiOutputResultData)
-        Dim header As DataRow = customInfo.GokiTaihiHeaderDs.Tables(0).Rows(0)
+        Dim headers As DataTable = customInfo.GokiTaihiHeaderDs.Tables(0)
+        Dim header As DataRow = headers.Rows(0)
+        Dim months As Boolean = headers.Rows.Count > 1
         AddHeaderText("txtKomonsakiName", Convert.ToString(header("KomonsakiName")))
-        AddHeaderText("txtKikan", KikanText(header) & "　（単位：" & Convert.ToString(header("Tanni")) & "）")
-        ' 各期の列の見出しはヘッダのその期の年と見出し
+        AddHeaderText("txtKikan", "（単位：" & Convert.ToString(header("Tanni")) & "）")
+        ' 各期の列の見出しはヘッダのその期の年と見出し（月の範囲では見出しは月ごとの期間の行に）
         For i As Integer = 1 To 5
-            SetColumnCaption("Kingaku" & i, WarekiText(header("Gengo" & i), header("Nen" & i), Nothing) & Convert.ToString(header("Midashi" & i)))
+            SetColumnCaption("Kingaku" & i, WarekiText(header("Gengo" & i), header("Nen" & i), Nothing) & If(months, "", Convert.ToString(header("Midashi" & i))))
         Next
-        Me.DataSource = customInfo.GokiTaihiMeisaiDs.Tables(0)
+        ' 明細の各行にその月(Tsukisu)のヘッダの期間（と月の範囲では見出し）
+        Dim meisai As DataTable = customInfo.GokiTaihiMeisaiDs.Tables(0).Copy()
+        meisai.Columns.Add("TsukiKikan", GetType(String))
+        For Each row As DataRow In meisai.Rows
+            Dim tsuki As DataRow = headers.Select("Tsukisu = " & Convert.ToString(row("Tsukisu")))(0)
+            row("TsukiKikan") = KikanText(tsuki) & If(months, "　" & Convert.ToString(tsuki("Midashi5")), "")
+        Next
+        Me.DataSource = meisai
     End Sub
 
     ''' <summary>ヘッダの期間（損益計算書は事業年度の自～至）。</summary>

@@ -1,3 +1,4 @@
+Imports System.Text.RegularExpressions
 ''' <summary>
 ''' The comparison statements of page 09 (決算処理), each pressed on its own menu button on the seeded client, April
 ''' typed, PDF chosen, printed with F9: J02GtOutputJobTests' April voucher (売上高 110,000; 普通預金 121,000 with its tax) shows in the report.
@@ -7,13 +8,21 @@ Public Class J09KsHikakuJobTests
 
     <Theory>
     <InlineData("mnuKsSankiHikakuSonnekiOutput", "ZaiKsSankiHikakuSonnekiOutputEditControl", "110,000")>
-    <InlineData("mnuKsGokiTaihiSonnekiOutput", "ZaiKsGokiTaihiSonnekiOutputEdit", "110,000")>
-    <InlineData("mnuKsGokiTaihiTaishakuOutput", "ZaiKsGokiTaihiTaishakuOutputEdit", "121,000")>
-    Public Sub ComparisonStatementsPrintAprilsAmounts(menuID As String, reportClass As String, amount As String)
-        Dim result = J02GtOutputJobTests.Print(menuID, reportClass, "uclFromOutputMonth uclToOutputMonth")
+    <InlineData("mnuKsGokiTaihiSonnekiOutput", "ZaiKsGokiTaihiSonnekiOutputEdit", "110,000", True)>
+    <InlineData("mnuKsGokiTaihiTaishakuOutput", "ZaiKsGokiTaihiTaishakuOutputEdit", "121,000", True)>
+    Public Sub ComparisonStatementsPrintAprilsAmounts(menuID As String, reportClass As String, amount As String, Optional yearRange As Boolean = False)
+        ' The five-period statements from April to March: each month on a page of its own under its period, its accounts once.
+        Dim result = J02GtOutputJobTests.Print(menuID, reportClass, "uclFromOutputMonth uclToOutputMonth",
+                                               Sub(screen) If yearRange Then DirectCast(screen.Controls.Find("uclToOutputMonth", True).Single(), Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor).Value = 3)
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
         Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
         Assert.Contains(amount, result.Text)
+        If yearRange Then
+            Assert.Equal(12, Regex.Matches(result.Text, "=== Page \d+ / 12 ").Count)
+            Assert.Equal(12, Regex.Matches(result.Text, "TextBox txtTsukiKikan: ").Count)
+            Assert.Equal(12, Regex.Matches(result.Text, "TextBox KamokuName: " & If(reportClass.Contains("Taishaku"), "普通預金", "売上高") & "\r?$", RegexOptions.Multiline).Count)
+            Assert.Matches("TextBox txtTsukiKikan: 令和8年\S+　4月期\r?\n", result.Text)
+        End If
     End Sub
 
 End Class
