@@ -40,7 +40,7 @@ Public Class ZaiBmSonnekiOutputEdit
         Dim customInfo As ZaiBmSonnekiOutputResultData = CType(Me.OutputInfo.Customize, ZaiBmSonnekiOutputResultData)
         Dim header As DataRow = customInfo.SonnekiOutputHeaderDs(customInfo.HairetsuNumber).Tables(0).Rows(0)
         AddHeaderText("txtTitle", Convert.ToString(header("Title")))
-        AddHeaderText("txtKikan", WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD")) & "　（単位：" & Convert.ToString(header("Tanni")) & "）")
+        AddHeaderText("txtKikan", WarekiText(header("TeishutsuGengo"), header("TeishutsuNen"), header("TeishutsuTsuki")) & "分　（" & WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD")) & "）　（単位：" & Convert.ToString(header("Tanni")) & "）")
         ' 部門の列の見出しはヘッダの各部門の名前
         For i As Integer = 1 To 6
             SetColumnCaption("RuikeiKingaku" & i, Convert.ToString(header("BumonName" & i)))

@@ -35,7 +35,13 @@ Public Class ZaiBmYosanKanriOutputEdit
         Dim customInfo As ZaiBmYosanKanriOutputResultData = CType(Me.OutputInfo.Customize, ZaiBmYosanKanriOutputResultData)
         Dim header As DataRow = customInfo.YosanKanriHeaderDs(customInfo.HairetsuNumber).Tables(0).Rows(0)
         AddHeaderText("txtBumonName", Convert.ToString(header("BumonCode")) & " " & Convert.ToString(header("BumonName")) & "　" & Convert.ToString(header("ShoTitle")))
-        AddHeaderText("txtKikan", WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD")) & "　（単位：" & Convert.ToString(header("Tanni")) & "）")
+        AddHeaderText("txtKikan", WarekiText(header("KessanDateGGG"), header("KessanDateYY"), header("KessanDateMM")) & "分　（" & WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD")) & "）　（単位：" & Convert.ToString(header("Tanni")) & "）")
+        ' 円の表でもロジック(087)は予算の金額だけを 1000 で割る（予算は千円で出す）ので、予算の列の見出しに千円と書く
+        If Convert.ToString(header("Tanni")) = "円" Then
+            SetColumnCaption("TogetsuYosan", "当月予算(千円)")
+            SetColumnCaption("RuikeiYosan", "累計予算(千円)")
+            SetColumnCaption("NenkanYosan", "年間予算(千円)")
+        End If
         Me.DataSource = customInfo.YosanKanriMeisaiDs(customInfo.HairetsuNumber).Tables(0)
     End Sub
 

@@ -18,11 +18,11 @@ Public Class BBmRengetsuYosanKanriJobTests
     Private Const SerialNumber As Integer = 99601
 
     <Theory>
-    <InlineData("mnuBmSonnekiOutput", "ZaiBmSonnekiOutputEditControl", "B60部門", "6,060", True)>
+    <InlineData("mnuBmSonnekiOutput", "ZaiBmSonnekiOutputEditControl", "B60部門", "6,060", True, "txtKikan: 令和8年4月分　（令和8年4月1日～令和9年3月31日）")>
     <InlineData("mnuBmRengetsuOutput", "ZaiBmRengetsuOutputEditControl", "B60部門", "6,060", False)>
-    <InlineData("mnuBmYosanKanriOutput", "ZaiBmYosanKanriOutputEditControl", "B60部門", "6,060", False)>
+    <InlineData("mnuBmYosanKanriOutput", "ZaiBmYosanKanriOutputEditControl", "B60部門", "6,060", False, "txtKikan: 令和8年4月分　（令和8年4月1日～令和9年3月31日）　（単位：円）|Label lblTogetsuYosan: 当月予算(千円)")>
     <InlineData("mnuKaYosanKanriOutput", "ZaiKaYosanKanriOutputEditControl", "支払手数料", "TogetsuHassei: 6", False)>
-    Public Sub PrintsTheDepartmentsVoucherOfTheMonth(menuID As String, report As String, shown As String, amount As String, byParents As Boolean)
+    Public Sub PrintsTheDepartmentsVoucherOfTheMonth(menuID As String, report As String, shown As String, amount As String, byParents As Boolean, Optional header As String = Nothing)
         Dim job As New BMenuJob(Function(f) False)
         Dim reports As String() = Nothing
         ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}},
@@ -50,6 +50,12 @@ Public Class BBmRengetsuYosanKanriJobTests
         Dim text As String = Assert.Single(reports)
         Assert.Contains(shown, text)
         Assert.Contains(amount, text)
+        ' The header's period: the month printed, in its fiscal year; a table in yen says its budgets are in thousands (087 divides them alone).
+        If header IsNot Nothing Then
+            For Each part As String In header.Split("|"c)
+                Assert.Contains(part, text)
+            Next
+        End If
     End Sub
 
 End Class
