@@ -415,7 +415,7 @@ Partial Public Class CZaiKessanKomokuHeaderData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiKessanKomokuHeaderRow(ByVal KomonsakiName As String, ByVal DaiBunrui As String, ByVal ShoBunrui As String, ByVal FromJigyoNendo As Date, ByVal ToJigyoNendo As Date, ByVal TeishutsuHiduke As String, ByVal Tanni As String) As C_ZaiKessanKomokuHeaderRow
+        Public Overloads Function AddC_ZaiKessanKomokuHeaderRow(ByVal KomonsakiName As String, ByVal DaiBunrui As String, ByVal ShoBunrui As String, ByVal FromJigyoNendo As String, ByVal ToJigyoNendo As String, ByVal TeishutsuHiduke As String, ByVal Tanni As String) As C_ZaiKessanKomokuHeaderRow
             Dim rowC_ZaiKessanKomokuHeaderRow As C_ZaiKessanKomokuHeaderRow = CType(Me.NewRow,C_ZaiKessanKomokuHeaderRow)
             Dim columnValuesArray() As Object = New Object() {KomonsakiName, DaiBunrui, ShoBunrui, FromJigyoNendo, ToJigyoNendo, TeishutsuHiduke, Tanni}
             rowC_ZaiKessanKomokuHeaderRow.ItemArray = columnValuesArray
@@ -458,9 +458,9 @@ Partial Public Class CZaiKessanKomokuHeaderData
             MyBase.Columns.Add(Me.columnDaiBunrui)
             Me.columnShoBunrui = New Global.System.Data.DataColumn("ShoBunrui", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShoBunrui)
-            Me.columnFromJigyoNendo = New Global.System.Data.DataColumn("FromJigyoNendo", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnFromJigyoNendo = New Global.System.Data.DataColumn("FromJigyoNendo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFromJigyoNendo)
-            Me.columnToJigyoNendo = New Global.System.Data.DataColumn("ToJigyoNendo", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnToJigyoNendo = New Global.System.Data.DataColumn("ToJigyoNendo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnToJigyoNendo)
             Me.columnTeishutsuHiduke = New Global.System.Data.DataColumn("TeishutsuHiduke", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTeishutsuHiduke)
@@ -689,10 +689,10 @@ Partial Public Class CZaiKessanKomokuHeaderData
             End Set
         End Property
         
-        Public Property FromJigyoNendo() As Date
+        Public Property FromJigyoNendo() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableC_ZaiKessanKomokuHeader.FromJigyoNendoColumn.ColumnName),Date)
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanKomokuHeader.FromJigyoNendoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanKomokuHeader' にある列 'FromJigyoNendo' の値は DBNull です。", e)
                 End Try
@@ -713,10 +713,10 @@ Partial Public Class CZaiKessanKomokuHeaderData
             End Set
         End Property
         
-        Public Property ToJigyoNendo() As Date
+        Public Property ToJigyoNendo() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableC_ZaiKessanKomokuHeader.ToJigyoNendoColumn.ColumnName),Date)
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiKessanKomokuHeader.ToJigyoNendoColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKessanKomokuHeader' にある列 'ToJigyoNendo' の値は DBNull です。", e)
                 End Try

@@ -179,7 +179,7 @@ Public Class J06KbJobTests
     ''' </summary>
     <Theory>
     <InlineData("mnuKbKeieiBunsekiOutput", "ZaiKbKeieiBunsekiOutputEdit", "uclFromOutputMonth uclToOutputMonth", False, "Title: 経営分析資料|Form ZaiKbEigyoNaiyoShirabeOutputEdit|Kingaku(1):                 110")>
-    <InlineData("mnuKbKessanKomokuOutput", "ZaiKbKessanKomokuOutputEdit", "uclOutputMonth", True, "KomonsakiName: サンプル商事株式会社|TaiKingaku(1):             121,000|SonKingaku(6):             110,000|TaiKingaku(5):              30,000|TaiKingaku(6):              50,000|TaiKingaku(7):              50,000")>
+    <InlineData("mnuKbKessanKomokuOutput", "ZaiKbKessanKomokuOutputEdit", "uclOutputMonth", True, "KomonsakiName: サンプル商事株式会社|FromJigyoNendo: 令和 8年 4月 1日|ToJigyoNendo: 令和 9年 3月31日|TaiKingaku(1):             121,000|SonKingaku(6):             110,000|TaiKingaku(5):              30,000|TaiKingaku(6):              50,000|TaiKingaku(7):              50,000")>
     Public Sub AnalysisReportIsListedAndPrinted(menuID As String, reportClass As String, months As String, purchases As Boolean, printed As String)
         Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
         Try
