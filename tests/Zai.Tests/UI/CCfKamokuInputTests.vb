@@ -40,4 +40,25 @@ Public Class CCfKamokuInputTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' 出力指示 (F9) of 08-41 from its menu button: the print dialog's PDF and 印刷 (F9) print the cash-flow account list
+    ''' (ZaiCfKamokuOutputEdit, which no part held): the seeded accounts by code and name.
+    ''' </summary>
+    <Fact>
+    Public Sub PrintListsTheCashFlowAccounts()
+        Dim reports As String() = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If Not f.Controls.Find("optPdf", True).Any() Then Return False
+                                    DirectCast(f.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                    BMenuJob.Press(f, 9)
+                                    Return False
+                                End Function)
+        CCfCashFlowOn.Run("1", Sub() reports = Printed.Reports("ZaiCfKamokuOutputEdit", Sub() job.Run("mnuCfKamokuInput", Sub(frm) BMenuJob.Press(frm, 9))))
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Dim report As String = Assert.Single(reports)
+        Assert.Contains("キャッシュ・フロー科目情報一覧表", report)
+        Assert.Contains("CFKamokuCode: 0020", report)
+        Assert.Contains("CFKamokuName: 営業収入", report)
+    End Sub
+
 End Class
