@@ -102,6 +102,51 @@ Public Class BBmZandakaInputJobTests
         Assert.True(closed)
     End Sub
 
+    ''' <summary>
+    ''' 出力指示 (F9) of 05-37 from its menu button, after the department code is typed: the print dialog's 月別 (April) or
+    ''' 連月, PDF and 印刷 (F9) print the department's April voucher (支払手数料 6,161) on the balance list
+    ''' (ZaiBmZandakaTangetsuOutputEdit / ZaiBmZandakaRengetsuOutputEdit, which no part held; the department balances'
+    ''' function gave no KariKashiKbn, and the SQL stand-in answered its query with "Internal connection fatal error").
+    ''' </summary>
+    <Theory>
+    <InlineData("optOutputStyle0", "ZaiBmZandakaTangetsuOutputEdit", "TogetsuZandaka: 6,161")>
+    <InlineData("optOutputStyle1", "ZaiBmZandakaRengetsuOutputEdit", "Zandaka1: 6,161")>
+    Public Sub PrintListsTheDepartmentsBalance(style As String, report As String, amount As String)
+        Dim reports As String() = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If Not f.Controls.Find(style, True).Any() Then Return False
+                                    DirectCast(f.Controls.Find(style, True).Single(), RadioButton).Checked = True
+                                    ' 月指定 (the monthly list's month): April
+                                    If style = "optOutputStyle0" Then DirectCast(f.Controls.Find("uclMonthShitei", True).Single(), Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor).Value = 4
+                                    DirectCast(f.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                    BMenuJob.Press(f, 9)
+                                    Return False
+                                End Function)
+        ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}},
+            Sub()
+                Try
+                    Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, @p0, 'B37', N'B37部門', '', '0', '0', '0', '0', 1)", BumonNaibuID)
+                    Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 7, @p0, 6161, 1, 6161, 6161)",
+                            BumonNaibuID, New Date(2026, 4, 20))
+                    reports = Printed.Reports(report, Sub() job.Run("mnuBmZandakaInput", Sub(screen)
+                                                                                             Dim code As Control = screen.Controls.Find("uclBumonCode", True).Single()
+                                                                                             J02SwJobTests.TypeInto(code, "B37")
+                                                                                             PMsPage01JobTests.Validated(code)
+                                                                                             BMenuJob.Press(screen, 9)
+                                                                                         End Sub))
+                Finally
+                    Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", BumonNaibuID)
+                    Db.Exec("DELETE FROM M_ZaiBumonKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID)
+                    Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID)
+                End Try
+            End Sub)
+        Assert.True(job.Errors.Count = 0, String.Join(vbLf, job.Errors) & vbLf & String.Join(" | ", job.Messages))
+        Dim text As String = Assert.Single(reports)
+        Assert.Contains("BumonName: B37部門", text)
+        Assert.Contains("KamokuName: 支払手数料", text)
+        Assert.Contains(amount, text)
+    End Sub
+
     ''' <summary>The control the keyboard's keys go to.</summary>
     Private Shared Function Focused(ByVal parent As Control) As Control
         For Each c As Control In parent.Controls

@@ -82,6 +82,47 @@ Public Class M4BmYosanInputJobTests
         Assert.Equal(New String() {"511 1 10000 10000"}, stored.ToArray())
     End Sub
 
+    ''' <summary>
+    ''' 出力指示 (F9) of 05-36 from its menu button, after an annual budget is typed on the department's first account: the
+    ''' print dialog's PDF and 印刷 (F9) print the department's budget list (ZaiBmYosanOutputEdit, which no part held): the
+    ''' account with its twelve months and the year.
+    ''' </summary>
+    <Fact>
+    Public Sub PrintListsTheTypedBudget()
+        Dim reports As String() = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If Not f.Controls.Find("optPdf", True).Any() Then Return False
+                                    DirectCast(f.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                    BMenuJob.Press(f, 9)
+                                    Return False
+                                End Function)
+        Try
+            Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, BumonLevel, SortNumber, KyotsuhiBumon) VALUES ('0001', 1, @p0, 'M4P', N'M4予算印刷', '0', @p0, '0')", BumonNaibuID)
+            ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}},
+                Sub() reports = Printed.Reports("ZaiBmYosanOutputEdit", Sub() job.Run("mnuBmYosanInput", Sub(screen)
+                                                                                                        Dim bumon As Control = screen.Controls.Find("uclBumonCode", True).Single()
+                                                                                                        J02SwJobTests.TypeInto(bumon, "M4P")
+                                                                                                        PMsPage01JobTests.Validated(bumon)
+                                                                                                        Dim sheet = DirectCast(screen.Controls.Find("shtBumonYosan", True).Single(), JalnorexSheetEx)
+                                                                                                        sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(2, 0)
+                                                                                                        sheet.EditState = True
+                                                                                                        sheet.Controls.OfType(Of DataGridView)().Single().EditingControl.Text = "120000"
+                                                                                                        sheet.EditState = False
+                                                                                                        Application.DoEvents()
+                                                                                                        BMenuJob.Press(screen, 9)
+                                                                                                    End Sub)))
+        Finally
+            Db.Exec("DELETE FROM M_ZaiBumonYosan WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID)
+            Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID)
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(vbLf, job.Errors) & vbLf & String.Join(" | ", job.Messages))
+        Dim text As String = Assert.Single(reports)
+        Assert.Contains("BumonName: M4予算印刷", text)
+        Assert.Contains("KamokuName: 売上高", text)
+        Assert.Contains("YosanGaku1: 10,000", text)
+        Assert.Contains("NenYosanGaku: 120,000", text)
+    End Sub
+
     Private Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)
         Using cmd As New SqlCommand(sql, con)
             For i As Integer = 0 To values.Length - 1
