@@ -2154,8 +2154,16 @@ Namespace GrapeCity.Win.ElTabelle
             RaiseEvent EnteredCell(Me, EventArgs.Empty)
         End Sub
 
+        ''' <summary>The cell whose typed value was stored: its change is told once its edit is left and not refused</summary>
+        Private m_Changed As MPosition?
+
         Protected Overrides Sub OnCellEdited(row As Integer, column As Integer)
             RaiseEvent CellNotify(Me, New MCellNotifyEventArgs(ToMPosition(row, column), CellNotifyEvents.DataValueChanged))
+            ' a typed value changes the cell as the control does, after LeaveEdit (which may refuse it)
+            If BeforeEdit IsNot Nothing AndAlso View.IsCurrentCellInEditMode Then
+                m_Changed = ToMPosition(row, column)
+                Return
+            End If
             RaiseEvent CellValueChanged(Me, New MCellValueChangedEventArgs(ToMPosition(row, column)))
         End Sub
 
@@ -2177,6 +2185,9 @@ Namespace GrapeCity.Win.ElTabelle
             Dim e As New MLeaveEditEventArgs(ToMPosition(row, column))
             ' a handler validates the edit with MKeyAction.Validation or LastColumn (CommitEdit)
             LeaveEditing(row, column, Sub() RaiseEvent LeaveEdit(Me, e))
+            Dim changed As MPosition? = m_Changed
+            m_Changed = Nothing
+            If changed.HasValue AndAlso Not e.Cancel Then RaiseEvent CellValueChanged(Me, New MCellValueChangedEventArgs(changed.Value))
             If e.NewPositionSet Then
                 ' a handler chose the cell to go to after the edit
                 Dim redirect As MPosition = e.NewPosition

@@ -168,4 +168,56 @@ Public Class M4BmDepartmentListJobTests
         gw.SetData(context, kind, data)
     End Sub
 
+    ''' <summary>
+    ''' 05-33 任意集計先 from its menu button: in the 設定 dialog of a summary department, a child code no department has
+    ''' (555) is refused with its message alone (before: "Index was outside the bounds of the array." first), and the
+    ''' child's code typed next into the same cell is saved by 確認 as the summary department's child.
+    ''' </summary>
+    <Fact>
+    Public Sub ARefusedChildCodeLetsTheNextCodeBeSaved()
+        Dim typed As Boolean = False
+        Dim job As New BMenuJob(Function(f)
+                                    If typed OrElse Not f.Controls.Find("dgdBumonHaifuShukei", True).Any() Then Return False
+                                    typed = True
+                                    Dim children = DirectCast(f.Controls.Find("dgdBumonHaifuShukei", True).Single(), JalnorexMultiRowSheetEx)
+                                    Dim view As DataGridView = children.Controls.OfType(Of DataGridView)().Single()
+                                    For Each code As String In {"555", "M47"}
+                                        children.ActivePosition = New GrapeCity.Win.ElTabelle.MPosition(0, 0, 0)
+                                        children.EditState = True
+                                        view.EditingControl.Text = code
+                                        children.EditState = False
+                                        Application.DoEvents()
+                                    Next
+                                    DirectCast(f.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                    Application.DoEvents()
+                                    Return False
+                                End Function)
+        Dim departments As Object()() = New Object()() {New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}}
+        Dim bumonKanri As Object() = ClientSettings.Switch(departments)
+        Dim saved As Object = Nothing
+        Try
+            Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 99461, 'M46', N'M4集計', '', '2', '0', '0', '0', 1)")
+            Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 99471, 'M47', N'M4子部門', '', '0', '0', '0', '0', 2)")
+            job.Run("mnuBmNinniShukeisakiInput", Sub(screen)
+                                                     Dim sheet = DirectCast(screen.Controls.Find("dgdBumonInfo", True).Single(), JalnorexMultiRowSheetEx)
+                                                     Dim view As DataGridView = sheet.Controls.OfType(Of DataGridView)().Single()
+                                                     ' A click on the summary department's 設定 button cell opens the dialog answered above.
+                                                     Dim button As Drawing.Rectangle = sheet.PositionToRectangle(New GrapeCity.Win.ElTabelle.MPosition(0, 3, 0))
+                                                     Dim hit = view.HitTest(button.X + 2, button.Y + 2)
+                                                     GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view, {New DataGridViewCellEventArgs(hit.ColumnIndex, hit.RowIndex)})
+                                                     Application.DoEvents()
+                                                 End Sub)
+            saved = Db.Scalar("SELECT HaihusakiBumonNaibuID FROM M_ZaiBumonHaifuShukei WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = 99461")
+        Finally
+            Db.Exec("DELETE FROM M_ZaiBumonHaifuShukei WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = 99461")
+            Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID IN (99461, 99471)")
+            ClientSettings.Restore(departments, bumonKanri)
+        End Try
+        Assert.True(typed, "the 設定 dialog did not open")
+        Assert.DoesNotContain(job.Messages, Function(m) m.Contains("Index was outside"))
+        Assert.Contains(job.Messages, Function(m) m.Contains("部門コードが正しくありません"))
+        Assert.True(job.Errors.Count = 0, String.Join(vbLf, job.Errors))
+        Assert.Equal(99471, CInt(saved))
+    End Sub
+
 End Class
