@@ -154,8 +154,16 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Return MyBase.ProcessDialogKey(keyData)
         End Function
 
-        ''' <summary>The exit key moving the focus on: KeyExit comes as the box loses the focus (after its Validated, before the next box's GotFocus), else after the move</summary>
+        ''' <summary>The exit key moving the focus on: KeyExit comes as the box loses the focus (after its Validated, before the next box's GotFocus), else after the move; none when the box's checks refuse the entry and keep the focus</summary>
         Private m_ExitKey As ExitKeys
+
+        Protected Overrides Sub OnValidating(e As CancelEventArgs)
+            ' held back while the checks run (a message they show takes the focus away)
+            Dim key As ExitKeys = m_ExitKey
+            m_ExitKey = ExitKeys.None
+            MyBase.OnValidating(e)
+            If Not e.Cancel Then m_ExitKey = key
+        End Sub
 
         Protected Overrides Sub OnLostFocus(e As EventArgs)
             RaiseKeyExit()

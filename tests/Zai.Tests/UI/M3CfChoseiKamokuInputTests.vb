@@ -55,4 +55,58 @@ Public Class M3CfChoseiKamokuInputTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' 08-42 from its menu button: a category no one has (99) typed into 調整入力区分 with Enter is refused with its
+    ''' message and loads no list of its own; 終了 then closes without a change and saves no row (the refused category's
+    ''' default row, kind 99 with 備考 財務より, was saved before).
+    ''' </summary>
+    <Fact>
+    Public Sub ARefusedCategoryLeavesNoRowOnClosing()
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            CCfCashFlowOn.Run("1", Sub() job.Run("mnuCfChoseiKamokuInput", Sub(screen)
+                                                                                Dim box As Control = screen.Controls.Find("uclChoseiInputKbn", True).Single().Controls.Find("txtChoseiKbn", True).Single()
+                                                                                For Each typed As String In {"99"}
+                                                                                    DirectCast(box, TextBoxBase).SelectAll()
+                                                                                    BMenuJob.Type(box, typed)
+                                                                                    box.PreProcessMessage(Message.Create(box.Handle, &H100, New IntPtr(CInt(Keys.Enter)), IntPtr.Zero))
+                                                                                    Application.DoEvents()
+                                                                                Next
+                                                                                BMenuJob.Press(screen, 12)
+                                                                            End Sub))
+            Assert.Contains(job.Messages, Function(m) m.Contains("調整入力区分が正しくありません"))
+            Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM M_ZaiCFChoseiKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChoseiInputKbn <> '01'")))
+            Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM M_ZaiCFChoseiKamoku WHERE JimushoID = '0001' AND NaibuID = 1")))
+            Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Finally
+            Db.Exec("DELETE FROM M_ZaiCFChoseiKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChoseiInputKbn <> '01'")
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 出力指示 (F9) of 08-42 from its menu button: the print dialog's PDF and 印刷 (F9) print the adjustment account
+    ''' list (ZaiCfChoseiKamokuOutputEdit, which no part held): the test's account by its category and name.
+    ''' </summary>
+    <Fact>
+    Public Sub PrintListsTheAdjustmentAccounts()
+        Dim reports As String() = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If Not f.Controls.Find("optPdf", True).Any() Then Return False
+                                    DirectCast(f.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                    BMenuJob.Press(f, 9)
+                                    Return False
+                                End Function)
+        Try
+            Db.Exec("INSERT INTO M_ZaiCFChoseiKamoku (JimushoID, NaibuID, ChoseiInputKbn, ChoseiKamokuNaibuID, DisplayOrder, ChoseiKamokuCode, ChoseiKamokuName, ChoseiKamokuKbn, DeleteKahiKbn, Biko, Kingaku) VALUES ('0001', 1, '01', 9842, 98, '0098', N'M3印刷科目', '1', 1, '', 0)")
+            CCfCashFlowOn.Run("1", Sub() reports = Printed.Reports("ZaiCfChoseiKamokuOutputEdit", Sub() job.Run("mnuCfChoseiKamokuInput", Sub(screen) BMenuJob.Press(screen, 9))))
+        Finally
+            Db.Exec("DELETE FROM M_ZaiCFChoseiKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChoseiKamokuNaibuID = 9842")
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+        Dim report As String = Assert.Single(reports)
+        Assert.Contains("調整科目一覧表", report)
+        Assert.Contains("ChoseiInputKbnName: 現金及び現金同等物の調整", report)
+        Assert.Contains("ChoseiKamokuName: M3印刷科目", report)
+    End Sub
+
 End Class
