@@ -31,9 +31,14 @@ Public Class ZaiGtHokokushikiShisanhyoOutputEditControl
             End If
             customInfo.HairetsuNumber = HairetsuNumber
             Me.OutputInfo.Customize = customInfo
-            Me.AddDocument(New ZaiGtHokokushikiShisanhyoOutputEdit(), OutputInfo)
+            Me.AddDocument(NewEdit(), OutputInfo)
         Next HairetsuNumber
 
     End Sub
+
+    ''' <summary>The page set's report (the account-style trial balance prints the same pages on its own report).</summary>
+    Protected Overridable Function NewEdit() As AREditBase
+        Return New ZaiGtHokokushikiShisanhyoOutputEdit()
+    End Function
 
 End Class
