@@ -39,17 +39,19 @@ Public Class ZaiKsGokiTaihiSonnekiOutputEdit
         Dim header As DataRow = headers.Rows(0)
         Dim months As Boolean = headers.Rows.Count > 1
         AddHeaderText("txtKomonsakiName", Convert.ToString(header("KomonsakiName")))
-        AddHeaderText("txtKikan", "（単位：" & Convert.ToString(header("Tanni")) & "）")
+        AddHeaderText("txtKikan", If(months, "", KikanText(header) & "　") & "（単位：" & Convert.ToString(header("Tanni")) & "）")
         ' 各期の列の見出しはヘッダのその期の年と見出し（月の範囲では見出しは月ごとの期間の行に）
         For i As Integer = 1 To 5
             SetColumnCaption("Kingaku" & i, WarekiText(header("Gengo" & i), header("Nen" & i), Nothing) & If(months, "", Convert.ToString(header("Midashi" & i))))
         Next
-        ' 明細の各行にその月(Tsukisu)のヘッダの期間（と月の範囲では見出し）
+        ' 月の範囲では明細の各行にその月(Tsukisu)のヘッダの期間と見出し（1か月なら期間はページの見出しに）
         Dim meisai As DataTable = customInfo.GokiTaihiMeisaiDs.Tables(0).Copy()
         meisai.Columns.Add("TsukiKikan", GetType(String))
         For Each row As DataRow In meisai.Rows
-            Dim tsuki As DataRow = headers.Select("Tsukisu = " & Convert.ToString(row("Tsukisu")))(0)
-            row("TsukiKikan") = KikanText(tsuki) & If(months, "　" & Convert.ToString(tsuki("Midashi5")), "")
+            If months Then
+                Dim tsuki As DataRow = headers.Select("Tsukisu = " & Convert.ToString(row("Tsukisu")))(0)
+                row("TsukiKikan") = KikanText(tsuki) & "　" & Convert.ToString(tsuki("Midashi5"))
+            End If
         Next
         Me.DataSource = meisai
     End Sub
