@@ -296,9 +296,18 @@ Public Class frmZaiKb2GyosekiSuii
         Next
         header("YosokuchiKaishiTsukisu") = tsukisu + 1
         d.Header.Tables(0).Rows.Add(header)
-        FillMonths(SonnekiMonths(1, Math.Min(12, tsukisu), kessanShiwake), d.HasseiData.Tables(0), "TogetsuTokiKingaku")
-        FillMonths(SonnekiMonths(1, Math.Min(12, tsukisu), kessanShiwake), d.RuikeiData.Tables(0), "RuikeiTokiKingaku")
+        FillMonths(SonnekiMonths(1, Math.Min(12, tsukisu), kessanShiwake).Select(AddressOf UriageRieki).ToList(), d.HasseiData.Tables(0), "TogetsuTokiKingaku")
+        FillMonths(SonnekiMonths(1, Math.Min(12, tsukisu), kessanShiwake).Select(AddressOf UriageRieki).ToList(), d.RuikeiData.Tables(0), "RuikeiTokiKingaku")
     End Sub
+
+    ''' <summary>業績推移表(075)の項目: 損益の最初の行(売上高)と利益の合計の行(科目の行でない行)</summary>
+    Private Shared Function UriageRieki(ByVal month As DataTable) As DataTable
+        Dim result As DataTable = month.Clone()
+        For Each row As DataRow In month.Rows
+            If result.Rows.Count = 0 OrElse row("GyoKbn").ToString() <> "0" Then result.ImportRow(row)
+        Next
+        Return result
+    End Function
 
     ''' <summary>行ごとに、月 m の列 Kingaku m へ月 m の表の元の列の値</summary>
     Friend Shared Sub FillMonths(ByVal months As List(Of DataTable), ByVal target As DataTable, ByVal source As String)

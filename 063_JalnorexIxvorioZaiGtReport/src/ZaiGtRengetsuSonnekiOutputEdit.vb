@@ -21,6 +21,8 @@ Public Class ZaiGtRengetsuSonnekiOutputEdit
         Me.lblTitle.Width = 10.8!
         SetTitle("連続損益計算書")
         AddColumn("KamokuName", "科目", "KamokuName", 1.6!, "")
+        ' A total line holds its name in GokeiName (046 ZaiGtRengetsuSonnekiOutputCreateLogic), printed in the name column.
+        Me.Detail.Controls.Add(New GrapeCity.ActiveReports.SectionReportModel.TextBox() With {.Name = "GokeiName", .DataField = "GokeiName", .Width = 1.6!, .Height = 0.2!})
         AddColumn("Kingaku1", "1", "Kingaku1", 0.62!, "#,##0")
         AddColumn("Kingaku2", "2", "Kingaku2", 0.62!, "#,##0")
         AddColumn("Kingaku3", "3", "Kingaku3", 0.62!, "#,##0")

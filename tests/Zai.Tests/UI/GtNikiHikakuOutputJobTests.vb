@@ -11,9 +11,9 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 Public Class GtNikiHikakuOutputJobTests
 
     <Theory>
-    <InlineData("mnuGtNikiHikakuSonnekiOutput", "ZaiGtNikiHikakuSonnekiOutputEditControl", "売上高", "TogetsuTokiKingaku: 110,000", "TogetsuZenKingaku: 50,000")>
+    <InlineData("mnuGtNikiHikakuSonnekiOutput", "ZaiGtNikiHikakuSonnekiOutputEditControl", "売上高", "TogetsuTokiKingaku: 110,000", "TogetsuZenKingaku: 50,000", "当期純損益")>
     <InlineData("mnuGtNikiHikakuTaishakuOutput", "ZaiGtNikiHikakuTaishakuOutputEditControl", "売掛金", "TokiKingaku: 110,000", "ZenZanKingaku: 50,000", "負債純資産")>
-    Public Sub F9PrintsBothPeriodsFigures(menuID As String, editName As String, account As String, toki As String, zenki As String, Optional total As String = Nothing)
+    Public Sub F9PrintsBothPeriodsFigures(menuID As String, editName As String, account As String, toki As String, zenki As String, total As String)
         Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
         Directory.CreateDirectory(dir)
         Dim before As String() = Directory.GetFiles(dir, editName & "-*")
@@ -32,8 +32,8 @@ Public Class GtNikiHikakuOutputJobTests
         Assert.Matches(New Regex(" KamokuName: " & account & "\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" " & toki & "\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" " & zenki & "\r?$", RegexOptions.Multiline), text)
-        ' The balance sheet's last total line.
-        If total IsNot Nothing Then Assert.Matches(New Regex(" KamokuName: " & total & "\r?$", RegexOptions.Multiline), text)
+        ' The statement's last total line.
+        Assert.Matches(New Regex(" KamokuName: " & total & "\r?$", RegexOptions.Multiline), text)
     End Sub
 
 End Class

@@ -154,13 +154,13 @@ Public Class J02GtOutputJobTests
 
     <Theory>
     <InlineData("mnuGtRengetsuTaishakuOutput", "ZaiGtRengetsuTaishakuOutputEditControl", "121,000", "KamokuName: 負債純資産\r?\n(?:.*\r?\n)*?.* Zandaka1: 121,000")>
-    <InlineData("mnuGtRengetsuSonnekiOutput", "ZaiGtRengetsuSonnekiOutputEditControl", "110,000")>
+    <InlineData("mnuGtRengetsuSonnekiOutput", "ZaiGtRengetsuSonnekiOutputEditControl", "110,000", "GokeiName: 当期純損益\r?\n(?:.*\r?\n)*?.* Kingaku1: 110,000")>
     Public Sub ComparisonAndMonthlyStatementsPrintAprilsAmounts(menuID As String, reportClass As String, amount As String, Optional total As String = Nothing)
         Dim result = Print(menuID, reportClass, "uclFromOutputMonth uclToOutputMonth")
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
         Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
         Assert.Contains(amount, result.Text)
-        ' The balance sheet's last total line, 負債純資産, with the voucher's amount.
+        ' The statement's last total line (負債純資産, 当期純損益) with the voucher's amount.
         If total IsNot Nothing Then Assert.Matches(New Regex(total), result.Text)
     End Sub
 

@@ -7,8 +7,8 @@ Imports System.Text.RegularExpressions
 Public Class J09KsHikakuJobTests
 
     <Theory>
-    <InlineData("mnuKsSankiHikakuSonnekiOutput", "ZaiKsSankiHikakuSonnekiOutputEditControl", "110,000")>
-    <InlineData("mnuKsGokiTaihiSonnekiOutput", "ZaiKsGokiTaihiSonnekiOutputEdit", "110,000", True)>
+    <InlineData("mnuKsSankiHikakuSonnekiOutput", "ZaiKsSankiHikakuSonnekiOutputEditControl", "110,000", False, "当期純損益")>
+    <InlineData("mnuKsGokiTaihiSonnekiOutput", "ZaiKsGokiTaihiSonnekiOutputEdit", "110,000", True, "当期純損益")>
     <InlineData("mnuKsGokiTaihiTaishakuOutput", "ZaiKsGokiTaihiTaishakuOutputEdit", "121,000", True, "負債純資産")>
     Public Sub ComparisonStatementsPrintAprilsAmounts(menuID As String, reportClass As String, amount As String, Optional yearRange As Boolean = False, Optional total As String = Nothing)
         ' The five-period statements from April to March: each month on a page of its own under its period, its accounts once.
@@ -17,7 +17,7 @@ Public Class J09KsHikakuJobTests
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
         Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
         Assert.Contains(amount, result.Text)
-        ' The balance sheet's last total line.
+        ' The statement's last total line.
         If total IsNot Nothing Then Assert.Contains(total, result.Text)
         If yearRange Then
             Assert.Equal(12, Regex.Matches(result.Text, "=== Page \d+ / 12 ").Count)

@@ -12,7 +12,7 @@ Public Class Kb2GraphJobTests
 
     <Theory>
     <InlineData("mnuKb2HikakuSonnekiBunkiten", "ZaiKbHikakuSonnekiBunkitenOutputEdit")>
-    <InlineData("mnuKb2GyosekiSuii", "ZaiKbGyosekiSuiiOutputEdit", True)>
+    <InlineData("mnuKb2GyosekiSuii", "ZaiKbGyosekiSuiiOutputEdit", True, "KamokuName#\d+: 当期純損益")>
     <InlineData("mnuKb2BsPlKosei", "ZaiKbBsPlKoseiOutputEdit", False, "BsHyojiName#\d+: 純資産")>
     <InlineData("mnuKb2SankiHikakuBsKosei", "ZaiKbSankiHikakuBsKoseiOutputEdit")>
     <InlineData("mnuKb2SankiHikakuPlKosei", "ZaiKbSankiHikakuPlKoseiOutputEdit", True)>
@@ -49,7 +49,7 @@ Public Class Kb2GraphJobTests
         Dim text As String = File.ReadAllText(Directory.GetFiles(dir, editName & "-*").Except(before).Single())
         Assert.Matches("Image0\d: \S", text)
         Assert.Contains("110,000", text)
-        ' A line the chart must show (the BS/PL chart: the net assets of the two-period balance sheet).
+        ' A line the chart must show (the BS/PL chart: the net assets of the two-period balance sheet; 業績推移図: the profit lines).
         If line IsNot Nothing Then Assert.Matches(line, text)
         ' A report whose header gives the period: the fiscal year's first and last day (4/1 to 3/31).
         If period Then Assert.Matches("FromJigyoNendoMM: 4\r?\n(?:.*\r?\n)*?.*FromJigyoNendoDD: 1\r?\n(?:.*\r?\n)*?.*ToJigyoNendoMM: 3\r?\n(?:.*\r?\n)*?.*ToJigyoNendoDD: 31", text)
