@@ -1644,7 +1644,7 @@ GO
 -- @KiKbn (as UF_ZaiShGetDenpyoUchiwake), in the columns of C_ZaiShKamokuShukeiMeisai:
 -- one row per account in use (M_ZaiKanjoKamoku.ShiyoKbn 1), and per sub-account when @HojoMeisaiKbn is '1' (KamokuKbn '2'),
 -- with the period's change of the account (KichuZogengaku: debit - credit for a debit account, credit - debit for a credit
--- account) and the amounts of its journal lines (UF_ZaiShGetShiwakeZeiMeisai) by tax category: FukazeiTorihiki 0,
+-- account, as the balances post the journal: UF_ZaiFwGetShiwakeTsukiMeisai, the tax kept apart on 仮受/仮払消費税) and the amounts of its journal lines (UF_ZaiShGetShiwakeZeiMeisai) by tax category: FukazeiTorihiki 0,
 -- YushutsuTorihiki 30-33, HikazeiTorihiki 34-36 and 72, TokuteiKazeiShiire 42-43, 52-53, 62-63, and the taxable sales
 -- (10-26, 37, 70), taxable imports (45, 46, 55, 65, 66) and taxable purchases (40-41, 44, 50-51, 54, 60-61, 64 and their
 -- 80%/50% forms) in total and by the national rate of their tax rate (3, 4, 6.3, 6.24, 7.8 %). UriageShiireKbn '0' for a
@@ -1659,7 +1659,7 @@ RETURN (
     SELECT K.YosoKbn, K.KamokuNaibuID, L.HojoNaibuID, K.KamokuCode, K.KamokuCodeChar, K.HyojiName,
            ISNULL(H.HojoCode, '') AS HojoCode, ISNULL(H.HyojiName, '') AS HojoHyojiName, K.BSPLKbn,
            CASE WHEN L.HojoNaibuID = 0 THEN '0' ELSE '2' END AS KamokuKbn,
-           CASE WHEN K.KariKashiKbn = '1' THEN -1 ELSE 1 END * ISNULL(A.KariKashiSagaku, 0) AS KichuZogengaku,
+           CASE WHEN K.KariKashiKbn = '1' THEN -1 ELSE 1 END * ISNULL(P.KariKashiSagaku, 0) AS KichuZogengaku,
            ISNULL(A.FukazeiTorihiki, 0) AS FukazeiTorihiki, ISNULL(A.YushutsuTorihiki, 0) AS YushutsuTorihiki, ISNULL(A.HikazeiTorihiki, 0) AS HikazeiTorihiki, ISNULL(A.TokuteiKazeiShiire, 0) AS TokuteiKazeiShiire, ISNULL(A.KazeiTorihikiTotal, 0) AS KazeiTorihikiTotal, ISNULL(A.KazeiTorihiki3percent, 0) AS KazeiTorihiki3percent, ISNULL(A.KazeiTorihiki4percent, 0) AS KazeiTorihiki4percent, ISNULL(A.KazeiTorihiki6_3percent, 0) AS KazeiTorihiki6_3percent, ISNULL(A.KazeiTorihiki6_24percent, 0) AS KazeiTorihiki6_24percent, ISNULL(A.KazeiTorihiki7_8percent, 0) AS KazeiTorihiki7_8percent, ISNULL(A.KazeiKamotsuTotal, 0) AS KazeiKamotsuTotal, ISNULL(A.KazeiKamotsu3percent, 0) AS KazeiKamotsu3percent, ISNULL(A.KazeiKamotsu4percent, 0) AS KazeiKamotsu4percent, ISNULL(A.KazeiKamotsu6_3percent, 0) AS KazeiKamotsu6_3percent, ISNULL(A.KazeiKamotsu6_24percent, 0) AS KazeiKamotsu6_24percent, ISNULL(A.KazeiKamotsu7_8percent, 0) AS KazeiKamotsu7_8percent, ISNULL(A.KazeiShiireTotal, 0) AS KazeiShiireTotal, ISNULL(A.KazeiShiire3percent, 0) AS KazeiShiire3percent, ISNULL(A.KazeiShiire4percent, 0) AS KazeiShiire4percent, ISNULL(A.KazeiShiire6_3percent, 0) AS KazeiShiire6_3percent, ISNULL(A.KazeiShiire6_24percent, 0) AS KazeiShiire6_24percent, ISNULL(A.KazeiShiire7_8percent, 0) AS KazeiShiire7_8percent, ISNULL(A.TokuteiKazeiShiireTotal, 0) AS TokuteiKazeiShiireTotal, ISNULL(A.TokuteiKazeiShiire6_3percent, 0) AS TokuteiKazeiShiire6_3percent, ISNULL(A.TokuteiKazeiShiire6_24percent, 0) AS TokuteiKazeiShiire6_24percent, ISNULL(A.TokuteiKazeiShiire7_8percent, 0) AS TokuteiKazeiShiire7_8percent,
            CASE WHEN K.KariKashiKbn = '1' THEN '0' ELSE '1' END AS UriageShiireKbn,
            CAST(ISNULL(NULLIF(K.TotalHyoKbn, ''), '0') AS int) AS HyoKbn, K.KamokuCode AS GyoRenban, '0' AS NameKbn, '' AS ShiteiHyojiNameH,
@@ -1675,7 +1675,6 @@ RETURN (
       LEFT JOIN M_ZaiHojoKamoku AS H ON H.JimushoID = @JimushoID AND H.NaibuID = @NaibuID AND H.KamokuNaibuID = L.KamokuNaibuID
                                     AND H.HojoNaibuID = L.HojoNaibuID
       LEFT JOIN (SELECT M.KamokuNaibuID, CASE WHEN @HojoMeisaiKbn = '1' THEN ISNULL(M.HojoNaibuID, 0) ELSE 0 END AS HojoNaibuID,
-                   SUM(CASE WHEN M.Side = '0' THEN M.SideKingaku ELSE -M.SideKingaku END) AS KariKashiSagaku,
                    SUM(CASE WHEN M.KazeiKbn = 0 THEN M.Kingaku ELSE 0 END) AS FukazeiTorihiki,
                    SUM(CASE WHEN M.KazeiKbn BETWEEN 30 AND 33 THEN M.Kingaku ELSE 0 END) AS YushutsuTorihiki,
                    SUM(CASE WHEN M.KazeiKbn IN (34, 35, 36, 72) THEN M.Kingaku ELSE 0 END) AS HikazeiTorihiki,
@@ -1708,6 +1707,14 @@ RETURN (
                        CASE WHEN CAST(@KessanShiwakeKbn AS int) = 1 THEN '1' ELSE '0' END, @ErrorSerialNumber) AS M
              GROUP BY M.KamokuNaibuID, CASE WHEN @HojoMeisaiKbn = '1' THEN ISNULL(M.HojoNaibuID, 0) ELSE 0 END) AS A
         ON A.KamokuNaibuID = L.KamokuNaibuID AND A.HojoNaibuID = L.HojoNaibuID
+      LEFT JOIN (SELECT M.KamokuNaibuID, CASE WHEN @HojoMeisaiKbn = '1' THEN ISNULL(M.HojoNaibuID, 0) ELSE 0 END AS HojoNaibuID, SUM(M.Kari - M.Kashi) AS KariKashiSagaku
+              FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, @KiKbn) AS M
+              JOIN UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS T ON T.KiKbn = CAST(@KiKbn AS int) AND T.Tsukisu = M.Tsukisu
+             WHERE T.KikanFrom >= (SELECT F.KikanFrom FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS F WHERE F.KiKbn = CAST(@KiKbn AS int) AND F.Tsuki = @FromMonth)
+               AND T.KikanTo <= (SELECT F.KikanTo FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS F WHERE F.KiKbn = CAST(@KiKbn AS int) AND F.Tsuki = @ToMonth)
+               AND (M.KessanNashi = 1 OR CAST(@KessanShiwakeKbn AS int) = 1)
+             GROUP BY M.KamokuNaibuID, CASE WHEN @HojoMeisaiKbn = '1' THEN ISNULL(M.HojoNaibuID, 0) ELSE 0 END) AS P
+        ON P.KamokuNaibuID = L.KamokuNaibuID AND P.HojoNaibuID = L.HojoNaibuID
      WHERE K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID AND K.ShiyoKbn = '1'
 )
 GO

@@ -1,5 +1,8 @@
+Imports System.Data.SqlClient
 Imports System.Reflection
+Imports System.Text.RegularExpressions
 Imports GrapeCity.Win.ElTabelle
+Imports Jalnorex.Ixvorio.Framework.DataAccess
 Imports Jalnorex.Ixvorio.Zai.Fw.UI
 
 ''' <summary>
@@ -56,17 +59,30 @@ Public Class PShKcJobTests
         Assert.Equal(500000D, CDec(stored))
     End Sub
 
-    ''' <summary>03-34: with the months typed, F9 runs the summary without an error.</summary>
+    ''' <summary>03-34: with the months typed, F9 runs the summary without an error; after the April sale (110,000, its 11,000
+    ''' tax kept apart) 仮受消費税 341 prints the tax as its change, as the balances post it.</summary>
     <Fact>
     Public Sub AccountSummaryF9RunsForTheTypedMonths()
         Dim job As New BMenuJob(Function(f) False)
-        job.Run("mnuShKamokuShukeihyoOutput", Sub(screen)
-                                                  DirectCast(screen.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
-                                                  DirectCast(screen.Controls.Find("uclToOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
-                                                  BMenuJob.Press(screen, 9)
-                                              End Sub)
+        Dim texts As String()
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            J02GtOutputJobTests.InsertVoucher(con)
+            Try
+                texts = Printed.Reports("ZaiShKamokuShukeihyoOutputEdit",
+                    Sub() job.Run("mnuShKamokuShukeihyoOutput", Sub(screen)
+                                                                  DirectCast(screen.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                                                  DirectCast(screen.Controls.Find("uclToOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                                                  BMenuJob.Press(screen, 9)
+                                                              End Sub))
+            Finally
+                J02GtOutputJobTests.DeleteVoucher(con)
+            End Try
+        End Using
         Assert.Empty(job.Errors)
         Assert.DoesNotContain(job.Messages, Function(m) m.Contains("エラー"))
+        Dim line As String = Regex.Match(texts.Single(), " Text KamokuCode\((\d+)\): 341\r?$", RegexOptions.Multiline).Groups(1).Value
+        Assert.Matches(New Regex(" Text ZogenGaku\(" & line & "\): +11,000\r?$", RegexOptions.Multiline), texts.Single())
     End Sub
 
     ''' <summary>10-31: OK with no months is refused; OK again with the months runs the check (the progress dialog shows again).</summary>
