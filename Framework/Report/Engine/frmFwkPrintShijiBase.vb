@@ -321,18 +321,8 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
         ''' <summary>サブシステムの参考フォントを使う場合True</summary>
         Public Property IsOriginalFont As Boolean
 
-        ''' <summary>PDF出力を選べる場合True</summary>
-        Public Property PDFButtonVisible As Boolean
-            Get
-                Return optPdf.Visible
-            End Get
-            Set(ByVal value As Boolean)
-                optPdf.Visible = value
-                If Not value AndAlso optPdf.Checked Then
-                    optPreview.Checked = True
-                End If
-            End Set
-        End Property
+        ''' <summary>プレビューの画面でPDF出力を選べる場合True</summary>
+        Public Property PDFButtonVisible As Boolean = True
 
         ''' <summary>選ばれている出力種類</summary>
         Protected ReadOnly Property SelectedOutputSyurui As OutputSyurui

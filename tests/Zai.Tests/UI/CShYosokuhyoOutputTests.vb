@@ -58,4 +58,24 @@ Public Class CShYosokuhyoOutputTests
         End Using
     End Sub
 
+    ''' <summary>F9 pressed twice over the whole period: after the first output the screen still offers no PDF (its designer hides
+    ''' it), and the second writes its workbook as the first without an error.</summary>
+    <Fact>
+    Public Sub PrintedTwiceOffersNoPdf()
+        Dim pdfShown As Boolean = True
+        Dim job As New BMenuJob(Function(f) False)
+        Dim books As String() = Printed.Reports("ZaiShYosokuhyoOutputEdit",
+            Sub() job.Run("mnuShYosokuhyoOutput", Sub(screen)
+                                                      For Each m In {Tuple.Create("uclFromOutputMonth", "4"), Tuple.Create("uclToOutputMonth", "3")}
+                                                          J02SwJobTests.TypeInto(screen.Controls.Find(m.Item1, True).Single().Controls.Find("txtTsukiAppoint", True).Single(), m.Item2)
+                                                      Next
+                                                      BMenuJob.Press(screen, 9)
+                                                      pdfShown = screen.Controls.Find("optPdf", True).Single().Visible
+                                                      BMenuJob.Press(screen, 9)
+                                                  End Sub))
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors) & String.Join(" | ", job.Messages))
+        Assert.False(pdfShown, "the PDF choice shows after the first output")
+        Assert.Equal(2, books.Length)
+    End Sub
+
 End Class
