@@ -354,13 +354,9 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
             ReportOutput.Execute(Me.UserContext, OrderedInfos(infos), SelectedOutputSyurui, IsShowMaxPage, isManualProgressPageUp, PrintButtonVisible, TreeViewVisible)
         End Sub
 
-        ''' <summary>出力順（降順の場合は加えた順の逆）</summary>
+        ''' <summary>出力順（画面が加えた順）</summary>
         Private Function OrderedInfos(ByVal infos As IEnumerable(Of OutputInfoItem)) As List(Of OutputInfoItem)
-            Dim list As New List(Of OutputInfoItem)(infos)
-            If OutputOrderDirection = Direction.Descending Then
-                list.Reverse()
-            End If
-            Return list
+            Return New List(Of OutputInfoItem)(infos)
         End Function
 
 #Region "帳票一覧"

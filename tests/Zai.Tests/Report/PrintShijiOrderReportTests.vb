@@ -6,13 +6,14 @@ Imports Jalnorex.Ixvorio.Zai.Sw.Data
 
 ''' <summary>
 ''' The print form's ReportStartCalling with an output list: a report with 0 copies is not printed,
-''' and a form whose OutputOrderDirection is Descending prints the list last to first.
+''' and a form whose OutputOrderDirection is Descending prints the list in the order the screen added it (06-42 adds its
+''' cover first).
 ''' </summary>
 <Collection("Database")>
 Public Class PrintShijiOrderReportTests
 
     <Fact>
-    Public Sub DescendingOrderPrintsLastFirstAndSkipsZeroCopies()
+    Public Sub DescendingOrderKeepsTheAddedOrderAndSkipsZeroCopies()
         Dim context = Program.CreateMenu().UserContext
         Dim list As New OutputInfoCollection()
         For Each day As Integer In {11, 12, 13}
@@ -34,7 +35,7 @@ Public Class PrintShijiOrderReportTests
         Dim text As String = File.ReadAllText(Directory.GetFiles(dir, "ZaiSwNikkeiHyoOutputEdit-*").Except(before).Single())
 
         Dim days = Regex.Matches(text, " TeishutsuHi: (\d+)\r?$", RegexOptions.Multiline).Cast(Of Match)().Select(Function(m) m.Groups(1).Value).ToArray()
-        Assert.Equal(New String() {"13", "11"}, days)
+        Assert.Equal(New String() {"11", "13"}, days)
     End Sub
 
     Private Shared Function NikkeiHyo(ByVal day As Integer) As ZaiSwNikkeiHyoOutputResultData

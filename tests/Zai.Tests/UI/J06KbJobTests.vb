@@ -175,11 +175,11 @@ Public Class J06KbJobTests
     ''' in its first line) and 06-42 決算書項目内容 (the voucher's 121,000, its tax with it, under 流動資産 and 110,000 under 経常損益, the total accounts
     ''' 普通預金 and 売上高 total into; with April's purchases of goods 30,000 from the deposit and of a building 50,000 on
     ''' account, 30,000 under 棚卸資産 and 50,000 under 固定資産 and 有形固定資産): April typed, PDF chosen, F9 prints the
-    ''' reports the list offers.
+    ''' reports the list offers (06-42's cover first: the file bears its name).
     ''' </summary>
     <Theory>
     <InlineData("mnuKbKeieiBunsekiOutput", "ZaiKbKeieiBunsekiOutputEdit", "uclFromOutputMonth uclToOutputMonth", False, "Title: 経営分析資料|Form ZaiKbEigyoNaiyoShirabeOutputEdit|Kingaku(1):                 110")>
-    <InlineData("mnuKbKessanKomokuOutput", "ZaiKbKessanKomokuOutputEdit", "uclOutputMonth", True, "KomonsakiName: サンプル商事株式会社|FromJigyoNendo: 令和 8年 4月 1日|ToJigyoNendo: 令和 9年 3月31日|TaiKingaku(1):             121,000|SonKingaku(6):             110,000|TaiKingaku(5):              30,000|TaiKingaku(6):              50,000|TaiKingaku(7):              50,000")>
+    <InlineData("mnuKbKessanKomokuOutput", "ZaiKbKessanKomokuHyoshiOutputEdit", "uclOutputMonth", True, "KomonsakiName: サンプル商事株式会社|FromJigyoNendo: 令和 8年 4月 1日|ToJigyoNendo: 令和 9年 3月31日|TaiKingaku(1):             121,000|SonKingaku(6):             110,000|TaiKingaku(5):              30,000|TaiKingaku(6):              50,000|TaiKingaku(7):              50,000")>
     Public Sub AnalysisReportIsListedAndPrinted(menuID As String, reportClass As String, months As String, purchases As Boolean, printed As String)
         Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
         Try
