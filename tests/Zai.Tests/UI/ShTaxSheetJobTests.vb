@@ -51,4 +51,55 @@ Public Class ShTaxSheetJobTests
         Assert.Matches(New Regex(" KazeiUriagedakaGokei: 110,000\r?$", RegexOptions.Multiline), keisan.Single())
     End Sub
 
+    ''' <summary>
+    ''' 03-41 税額計算書 after the sale (4/10, 110,000, tax 11,000) and a purchase (4/12, 仕入高 611 from 普通預金 131, 22,000,
+    ''' tax 2,200), both with 10% tax kept apart: for April typed, F9 works the tax out through the consumption-tax filing
+    ''' program's stand-in (stubs/Shz) and prints it: the sale's tax at 7.8% (8,580), less the purchase's (1,716) for the
+    ''' general method (6,800 rounded down to hundreds) and less 80% of it for the client's simplified method (1,700).
+    ''' </summary>
+    <Fact>
+    Public Sub TheTaxCalculationSheetPrintsTheTaxOfTheVouchers()
+        Dim text As String = PrintedAfterASaleAndAPurchase("mnuShZeigakuOutput", "ZaiShZeigakuOutputEditControl")
+        Assert.Matches(New Regex(" Jisseki\(2\): +8,580\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" Jisseki\(12\): +6,800\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" Jisseki\(13\): +1,700\r?$", RegexOptions.Multiline), text)
+    End Sub
+
+    ''' <summary>03-71 計算方法別比較表 after the same vouchers: the tax of each method (全額控除 6,800, 簡易課税 1,700).</summary>
+    <Fact>
+    Public Sub TheComparisonOfMethodsPrintsTheTaxOfTheVouchers()
+        Dim text As String = PrintedAfterASaleAndAPurchase("mnuShKeisanHohoBetsuOutput", "ZaiShKeisanHohoBetsuOutputEdit")
+        Assert.Matches(New Regex(" Zengaku\(2\): +8,580\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" Zengaku\(13\): +6,800\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" Kani\(13\): +1,700\r?$", RegexOptions.Multiline), text)
+    End Sub
+
+    Private Shared Function PrintedAfterASaleAndAPurchase(ByVal job As String, ByVal editClass As String) As String
+        Dim texts As String() = Nothing
+        Dim run As New BMenuJob(Function(f) False)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            J02GtOutputJobTests.Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, InputSortNumber, DenpyoNumber, DenpyoDate, " &
+                                          "KariKamokuNaibuID, KariHojoNaibuID, KariHasseigaku, KariSeikyuKbn, KashiKamokuNaibuID, KashiHojoNaibuID, KashiHasseigaku, KashiKariUkeShohizei, " &
+                                          "KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, IsZeigakuDenpyoOmit) " &
+                                          "VALUES ('0001', 1, 99341, 0, '0', 1, 341, @p0, 2, 0, 110000, '2', 5, 0, 110000, 11000, '1', '5', 10, '2', 110000, 1)", New Date(2026, 4, 10))
+            J02GtOutputJobTests.Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, InputSortNumber, DenpyoNumber, DenpyoDate, " &
+                                          "KariKamokuNaibuID, KariHojoNaibuID, KariHasseigaku, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
+                                          "KashiKamokuNaibuID, KashiHojoNaibuID, KashiHasseigaku, KashiSeikyuKbn, Kingaku, IsZeigakuDenpyoOmit) " &
+                                          "VALUES ('0001', 1, 99342, 0, '0', 2, 342, @p0, 6, 0, 22000, 2200, '1', '5', 40, '1', 2, 0, 22000, '2', 22000, 1)", New Date(2026, 4, 12))
+            Try
+                texts = Printed.Reports(editClass,
+                    Sub() run.Run(job, Sub(screen)
+                                           For Each name As String In {"uclFromOutputMonth", "uclToOutputMonth"}
+                                               J02SwJobTests.TypeInto(screen.Controls.Find(name, True).Single().Controls.Find("txtTsukiAppoint", True).Single(), "4")
+                                           Next
+                                           BMenuJob.Press(screen, 9)
+                                       End Sub))
+            Finally
+                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (99341, 99342)")
+            End Try
+        End Using
+        Assert.True(run.Errors.Count = 0, String.Join(Environment.NewLine, run.Errors))
+        Return texts.Single()
+    End Function
 End Class
