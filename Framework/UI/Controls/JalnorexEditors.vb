@@ -141,10 +141,21 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             End Set
         End Property
 
+        ''' <summary>The key that leaves the box (None for a key the box keeps)</summary>
+        Private Function GetExitKey(keyData As Keys) As ExitKeys
+            Return EditorSupport.GetExitKey(keyData, Me.SelectionStart = 0 AndAlso Me.SelectionLength = 0,
+                                            Me.SelectionStart >= Me.TextLength,
+                                            Me.Multiline AndAlso (Shortcuts Is Nothing OrElse Shortcuts.GetAction(keyData) = KeyActions.None))
+        End Function
+
+        ''' <summary>An arrow key that leaves the box goes to ProcessDialogKey, not to the text box's caret</summary>
+        Protected Overrides Function IsInputKey(keyData As Keys) As Boolean
+            If GetExitKey(keyData) <> ExitKeys.None Then Return False
+            Return MyBase.IsInputKey(keyData)
+        End Function
+
         Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
-            Dim key As ExitKeys = EditorSupport.GetExitKey(keyData, Me.SelectionStart = 0 AndAlso Me.SelectionLength = 0,
-                                                            Me.SelectionStart >= Me.TextLength,
-                                                            Me.Multiline AndAlso (Shortcuts Is Nothing OrElse Shortcuts.GetAction(keyData) = KeyActions.None))
+            Dim key As ExitKeys = GetExitKey(keyData)
             If key <> ExitKeys.None Then
                 m_ExitKey = key
                 EditorSupport.MoveFocus(Me, key, Shortcuts, keyData)
@@ -170,10 +181,19 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             MyBase.OnLostFocus(e)
         End Sub
 
+        ''' <summary>True while the box's KeyExit runs: a handler taking the focus back to the box (Focus) keeps it there, as if it had not left (the box is not entered again)</summary>
+        Private m_InKeyExit As Boolean
+
         Private Sub RaiseKeyExit()
             Dim key As ExitKeys = m_ExitKey
             m_ExitKey = ExitKeys.None
-            If key <> ExitKeys.None Then RaiseEvent KeyExit(Me, New KeyExitEventArgs(key))
+            If key = ExitKeys.None Then Return
+            m_InKeyExit = True
+            Try
+                RaiseEvent KeyExit(Me, New KeyExitEventArgs(key))
+            Finally
+                m_InKeyExit = False
+            End Try
         End Sub
 
         Protected Overrides Sub OnTextChanged(e As EventArgs)
@@ -193,6 +213,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                 Me.BackColor = FocusBackColor
             End If
             If HighlightText Then Me.SelectAll()
+            If m_InKeyExit Then Return
             MyBase.OnEnter(e)
         End Sub
 

@@ -327,7 +327,7 @@ Public Class J02SwJobTests
 
     ''' <summary>
     ''' Keys from the keyboard to the control that has the focus, as the message loop hands them on: digits as typed
-    ''' characters, "~" as Enter. Returns the names of the fields that took the digits, in turn.
+    ''' characters, "~" as Enter, "v" as the Down arrow. Returns the names of the fields that took the digits, in turn.
     ''' </summary>
     Friend Shared Function Keyboard(form As Form, keys As String) As String
         Dim took As New List(Of String)()
@@ -335,14 +335,14 @@ Public Class J02SwJobTests
         For Each ch As Char In keys
             Dim focused As Control = FocusedIn(form)
             If focused Is Nothing Then Continue For
-            Dim key As New IntPtr(If(ch = "~"c, Windows.Forms.Keys.Enter, Windows.Forms.Keys.D0 + AscW(ch) - AscW("0"c)))
+            Dim key As New IntPtr(If(ch = "~"c, Windows.Forms.Keys.Enter, If(ch = "v"c, Windows.Forms.Keys.Down, Windows.Forms.Keys.D0 + AscW(ch) - AscW("0"c))))
             Dim down As Message = Message.Create(focused.Handle, &H100, key, IntPtr.Zero)
             If focused.PreProcessControlMessage(down) <> PreProcessControlState.MessageProcessed Then
                 wndProc.Invoke(focused, New Object() {down})
                 Dim typed As Message = Message.Create(focused.Handle, &H102, New IntPtr(If(ch = "~"c, 13, AscW(ch))), IntPtr.Zero)
-                If focused.PreProcessControlMessage(typed) <> PreProcessControlState.MessageProcessed Then wndProc.Invoke(focused, New Object() {typed})
+                If ch <> "v"c AndAlso focused.PreProcessControlMessage(typed) <> PreProcessControlState.MessageProcessed Then wndProc.Invoke(focused, New Object() {typed})
                 wndProc.Invoke(focused, New Object() {Message.Create(focused.Handle, &H101, key, IntPtr.Zero)})
-                If ch <> "~"c Then
+                If ch <> "~"c AndAlso ch <> "v"c Then
                     Dim field As Control = focused
                     While Not (TypeOf field.Parent Is Form OrElse field.Parent.Name.StartsWith("pnl"))
                         field = field.Parent
@@ -499,6 +499,41 @@ Public Class J02SwJobTests
         Assert.DoesNotContain(job.Messages, Function(m) m.Contains("例外"))
         Assert.Equal("110,000", amount)
         Assert.Equal("11,000", tax)
+    End Sub
+
+    ''' <summary>
+    ''' 02-34: April's sale (110,000, the test's own) to verify; 100,000 typed into 金額 and the Down arrow pressed (the
+    ''' verify key): the box is marked as differing from the stored amount, and the cursor stays in it.
+    ''' </summary>
+    <Fact>
+    Public Sub VerifyFlagsARetypedAmountThatDiffers()
+        Dim flagged As Boolean, focusedName As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                J02GtOutputJobTests.Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
+                                              "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
+                                              "VALUES ('0001', 1, 99024, 0, '0', 904, @p0, 1, 0, 110000, 110000, 0, 0, '0', '0', 0, '2', 5, 0, 110000, 110000, 11000, 0, '1', '5', 10, '1', 110000, N'verify', 0, 1)", New Date(2026, 4, 10))
+                job.Run("mnuSwVerify", Sub(screen)
+                                           Dim month = screen.Controls.Find("uclVerifyTsuki", True).Single().Controls.Find("txtTsukiAppoint", True).Single()
+                                           TypeInto(month, "4")
+                                           GetType(Control).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(month, New Object() {Keys.Enter})
+                                           Application.DoEvents()
+                                           Dim kingaku = DirectCast(screen.Controls.Find("txtKingaku", True).Single(), JalnorexNumericEditor)
+                                           kingaku.Focus()
+                                           Application.DoEvents()
+                                           Keyboard(screen, "100000v")
+                                           flagged = kingaku.IsError
+                                           focusedName = FocusedIn(screen).Name
+                                       End Sub)
+            Finally
+                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99024")
+            End Try
+        End Using
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.True(flagged, "100,000 for the stored 110,000 was not marked")
+        Assert.Equal("txtKingaku", focusedName)
     End Sub
 
     ''' <summary>02-41: the machine setting (the common module's frmCmmMachineSetting) opens as its stand-in, which says what it stands in for and that the menu handed it nothing, and closes on 閉じる.</summary>
