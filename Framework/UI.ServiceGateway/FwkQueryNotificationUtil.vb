@@ -23,7 +23,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
     End Class
 
     ''' <summary>
-    ''' 照会用クエリー通知の受信。Connect した顧問先・サブシステム・識別子の通知が書き込まれると、
+    ''' 照会用クエリー通知の受信。Connect した顧問先・サブシステム・識別子の通知が他のユーザーに書き込まれると、
     ''' 画面のスレッドで NotificationEvent を起こす（一定間隔で新しい通知を読む）。
     ''' </summary>
     Public Class FwkQueryNotificationUtil
@@ -82,13 +82,16 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Try
                 Dim gw As New FwkQueryNotificationLogicGW
                 Dim found As New List(Of QueryNotificationData)
+                Dim lastNo As Long = m_LastNo
                 For Each ch As Channel In m_Channels.ToArray()
-                    found.AddRange(gw.GetNotifications(ch.UserContext, ch.NaibuID, ch.SubSystemID, ch.Identifier, m_LastNo))
+                    For Each n As QueryNotificationData In gw.GetNotifications(ch.UserContext, ch.NaibuID, ch.SubSystemID, ch.Identifier, m_LastNo)
+                        lastNo = Math.Max(lastNo, n.NotificationNo)
+                        ' 画面は通知を他ユーザーの更新として受ける（OtherUserUpdateData、OtherUserShiwakeInsert）：自分の更新の通知は渡さない
+                        If n.UserID <> ch.UserContext.User.UserID Then found.Add(n)
+                    Next
                 Next
+                m_LastNo = lastNo
                 found.Sort(Function(a, b) a.NotificationNo.CompareTo(b.NotificationNo))
-                For Each n As QueryNotificationData In found
-                    If n.NotificationNo > m_LastNo Then m_LastNo = n.NotificationNo
-                Next
                 For Each n As QueryNotificationData In found
                     RaiseEvent NotificationEvent(Me, New QueryNotificationEventArgs With {
                         .Identifier = n.Identifier, .SyoriID = n.SyoriID, .UserID = n.UserID,

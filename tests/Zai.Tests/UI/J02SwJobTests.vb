@@ -375,6 +375,61 @@ Public Class J02SwJobTests
     End Sub
 
     ''' <summary>
+    ''' 02-31: a voucher typed (No. 79, 4/10, 131 to 511, 110,000) and confirmed (F10), 4月 clicked in the month list (the
+    ''' voucher is written), and after a while (the notices of updates are read every 3 seconds) 4月 clicked again: the
+    ''' user's own save is no other user's update, so no refresh of other users' updates runs (its progress window,
+    ''' closing on a thread of its own, ended the program's message loop under Mono), and the screen goes on.
+    ''' </summary>
+    <Fact>
+    Public Sub AMonthClickedAfterSavingKeepsTheScreen()
+        Dim shown As New Concurrent.ConcurrentQueue(Of String)(), open As Boolean
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            job.Run("mnuSwShiwakeInput", Sub(screen)
+                                             Dim april = screen.Controls.Find("Button1", True).Single()
+                                             Dim selector = screen.Controls.Find("GetsujiSelector1", True).Single()
+                                             If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then ClickMonth(april)
+                                             Keyboard(screen, "79~4~10~131~511~110000~")
+                                             BMenuJob.Press(screen, 10)
+                                             ClickMonth(april)
+                                             ClickMonth(april)
+                                             Dim until As Date = Date.Now.AddSeconds(4)
+                                             While Date.Now < until
+                                                 Application.DoEvents()
+                                                 Threading.Thread.Sleep(50)
+                                             End While
+                                             ' The windows shown meanwhile, on any thread (the refresh shows its progress on a thread of its own).
+                                             Dim watching As Boolean = True
+                                             Dim watcher As New Threading.Thread(Sub()
+                                                                                     While Threading.Volatile.Read(watching)
+                                                                                         Try
+                                                                                             For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                                                                                 If f.GetType().Name = "frmDataUpdateProgress" Then shown.Enqueue(String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
+                                                                                             Next
+                                                                                         Catch ex As InvalidOperationException
+                                                                                         End Try
+                                                                                         Threading.Thread.Sleep(10)
+                                                                                     End While
+                                                                                 End Sub) With {.IsBackground = True}
+                                             watcher.Start()
+                                             ClickMonth(april)
+                                             Threading.Volatile.Write(watching, False)
+                                             watcher.Join()
+                                             open = Not screen.IsDisposed AndAlso screen.Visible
+                                         End Sub)
+        Finally
+            Using con As SqlConnection = Connection.Create("Pap05DB")
+                con.Open()
+                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND DenpyoNumber = 79 AND Kingaku = 110000")
+                J02GtOutputJobTests.Exec(con, "DELETE FROM T_FwkExclusion WHERE JimushoID = '0001' AND NaibuID = 1 AND DetailesFuncID = 'ZaiF'")
+            End Using
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Empty(shown.Distinct())
+        Assert.True(open)
+    End Sub
+
+    ''' <summary>
     ''' 02-37: with 27 May typed and 再集計 pressed, the grid lists the accounts with the day's voucher (普通預金 6,543 to
     ''' 現金, the test's own) in the debit column of 131 and the credit column of 111. With a second voucher of the day that
     ''' keeps its tax in it, as 02-31 saves 普通預金 to 売上高 110,000 at 10% outside tax (11,000 on the credit side), the
