@@ -13,7 +13,8 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' income statement print its figures on the seeded lines of their report (7, the seeded paper's); with a voucher of
 ''' 仮払消費税 (191, a consumption-tax element account) against 現金 the balance sheet prints that balance too; with one of
 ''' 現金 against 買掛金 (a liability, so the two-column sheet pads its shorter side with copies of its blank line) it prints
-''' the liability too.
+''' the liability too, and the sheet's totals balance: 資産 126,000 against 負債純資産 126,000, 純資産 the year's profit
+''' of 110,000.
 ''' </summary>
 <Collection("Database")>
 Public Class M2KsKessanshoJobTests
@@ -78,6 +79,10 @@ Public Class M2KsKessanshoJobTests
         Assert.Matches(New Regex(" KamokuName1: 仮\s+払\s+消\s+費\s+税\r?\n(?:.*\r?\n)*?.* Kingaku: 8,000\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" KamokuName1: 買\s+掛\s+金\r?\n(?:.*\r?\n)*?.* Kingaku: 5,000\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" KamokuNameL1: 売\s+上\s+高\r?\n(?:.*\r?\n)*?.* KingakuL: 110,000\r?$", RegexOptions.Multiline), text)
+        ' The balance sheet's totals, each with its own amount (the next amount before another line's name).
+        Assert.Matches(New Regex(" KamokuName1: 資\s+産\r?\n(?:(?!.* KamokuName1: ).*\r?\n)*?.* Kingaku: 126,000\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" KamokuName1: 純\s+資\s+産\r?\n(?:(?!.* KamokuName1: ).*\r?\n)*?.* Kingaku: 110,000\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" KamokuName1: 負\s+債\s+純\s+資\s+産\r?\n(?:(?!.* KamokuName1: ).*\r?\n)*?.* Kingaku: 126,000\r?$", RegexOptions.Multiline), text)
         ' The income statement's profit lines.
         Assert.Matches(New Regex(" KamokuNameL1: 営\s+業\s+損\s+益\r?\n(?:.*\r?\n)*?.* KingakuL: 110,000\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" KamokuNameL1: 当\s+期\s+純\s+損\s+益\r?\n(?:.*\r?\n)*?.* KingakuL: 110,000\r?$", RegexOptions.Multiline), text)
