@@ -575,7 +575,7 @@ Partial Public Class CZaiBumonHaifugakuOutputMeisaiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiBumonHaifugakuOutputMeisaiRow(ByVal KasenKbn As String, ByVal Renban As Integer, ByVal Tsukisu As Integer, ByVal TitleKbn As Integer, ByVal Kingaku1 As Decimal, ByVal Haifuritsu1 As String, ByVal Kingaku2 As Decimal, ByVal Haifuritsu2 As String, ByVal Kingaku3 As Decimal, ByVal Haifuritsu3 As String, ByVal Kingaku4 As Decimal, ByVal Haifuritsu4 As String, ByVal Kingaku5 As Decimal, ByVal Haifuritsu5 As String, ByVal Kingaku6 As Decimal, ByVal Haifuritsu6 As String, ByVal GyoRenban As Integer, ByVal KamokuCode As Integer, ByVal KamokuName As String, ByVal Kakko1 As String, ByVal Kakko2 As String, ByVal HaifuKijunCode As String, ByVal AmikakeKbn As String) As C_ZaiBumonHaifugakuOutputMeisaiRow
+        Public Overloads Function AddC_ZaiBumonHaifugakuOutputMeisaiRow(ByVal KasenKbn As String, ByVal Renban As Integer, ByVal Tsukisu As Integer, ByVal TitleKbn As Integer, ByVal Kingaku1 As Decimal, ByVal Haifuritsu1 As String, ByVal Kingaku2 As Decimal, ByVal Haifuritsu2 As String, ByVal Kingaku3 As Decimal, ByVal Haifuritsu3 As String, ByVal Kingaku4 As Decimal, ByVal Haifuritsu4 As String, ByVal Kingaku5 As Decimal, ByVal Haifuritsu5 As String, ByVal Kingaku6 As Decimal, ByVal Haifuritsu6 As String, ByVal GyoRenban As Integer, ByVal KamokuCode As String, ByVal KamokuName As String, ByVal Kakko1 As String, ByVal Kakko2 As String, ByVal HaifuKijunCode As String, ByVal AmikakeKbn As String) As C_ZaiBumonHaifugakuOutputMeisaiRow
             Dim rowC_ZaiBumonHaifugakuOutputMeisaiRow As C_ZaiBumonHaifugakuOutputMeisaiRow = CType(Me.NewRow,C_ZaiBumonHaifugakuOutputMeisaiRow)
             Dim columnValuesArray() As Object = New Object() {KasenKbn, Renban, Tsukisu, TitleKbn, Kingaku1, Haifuritsu1, Kingaku2, Haifuritsu2, Kingaku3, Haifuritsu3, Kingaku4, Haifuritsu4, Kingaku5, Haifuritsu5, Kingaku6, Haifuritsu6, GyoRenban, KamokuCode, KamokuName, Kakko1, Kakko2, HaifuKijunCode, AmikakeKbn}
             rowC_ZaiBumonHaifugakuOutputMeisaiRow.ItemArray = columnValuesArray
@@ -662,7 +662,7 @@ Partial Public Class CZaiBumonHaifugakuOutputMeisaiData
             MyBase.Columns.Add(Me.columnHaifuritsu6)
             Me.columnGyoRenban = New Global.System.Data.DataColumn("GyoRenban", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGyoRenban)
-            Me.columnKamokuCode = New Global.System.Data.DataColumn("KamokuCode", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKamokuCode = New Global.System.Data.DataColumn("KamokuCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamokuCode)
             Me.columnKamokuName = New Global.System.Data.DataColumn("KamokuName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamokuName)
@@ -1233,10 +1233,10 @@ Partial Public Class CZaiBumonHaifugakuOutputMeisaiData
             End Set
         End Property
         
-        Public Property KamokuCode() As Integer
+        Public Property KamokuCode() As String
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiBumonHaifugakuOutputMeisai.KamokuCodeColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiBumonHaifugakuOutputMeisai.KamokuCodeColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiBumonHaifugakuOutputMeisai' にある列 'KamokuCode' の値は DBNull です。", e)
                 End Try

@@ -1,4 +1,4 @@
-Imports Jalnorex.Ixvorio.Zai.Fw.UI
+﻿Imports Jalnorex.Ixvorio.Zai.Fw.UI
 
 ''' <summary>
 ''' Three department outputs of 060 on the department page (offered with the client's department management on, its
@@ -59,33 +59,50 @@ Public Class BBmRengetsuYosanKanriJobTests
     End Sub
 
     ''' <summary>
-    ''' 05-54 配賦額計算書 (mnuBmHaifugakuOutput): with a common-cost department (S1) that allocates to a department (A1),
-    ''' April typed, PDF chosen, F9 reads the common-cost department and the departments it allocates to into the report's
-    ''' department list (the two data sets of the same department table) and goes on to its figures: with no balance of
-    ''' the common-cost department it says in words that there is nothing to print, no exception.
+    ''' 05-54 配賦額計算書 (mnuBmHaifugakuOutput): a common-cost department (S1) that allocates to a department (A1) as
+    ''' 05-31/05-32 store them, 支払手数料 allocated by basis 1 (配賦率指定) at 100 % as 05-35 stores it (a fraction, 1), and an
+    ''' April voucher of 20,000 on S1 (its balances recalculated as saving a voucher does). April typed, PDF chosen, F9 prints
+    ''' 支払手数料 with S1's own 20,000 and the 20,000 allocated to A1, each at 100 %.
     ''' </summary>
     <Fact>
-    Public Sub AllocationStatementReadsTheCommonCostDepartments()
+    Public Sub AllocationStatementPrintsTheCommonCostAndItsAllocation()
         Dim job As New BMenuJob(Function(f) False)
+        Dim reports As String() = Nothing
         ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}},
             Sub()
                 Try
                     Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 99611, 'S1', N'共通部門', '', '1', '0', '0', '0', 1)")
                     Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 99612, 'A1', N'営業部門', '', '0', '0', '0', '0', 2)")
                     Db.Exec("INSERT INTO M_ZaiBumonHaifuShukei (JimushoID, NaibuID, BumonNaibuID, HaihusakiBumonNaibuID, BumonCode, KyotsuhiBumon) VALUES ('0001', 1, 99611, 99612, 'S1', '1')")
-                    job.Run("mnuBmHaifugakuOutput", Sub(screen)
+                    Db.Exec("INSERT INTO M_ZaiHaifuKijun (JimushoID, NaibuID, BumonNaibuID, KamokuNaibuID, HaifuKijunCode) VALUES ('0001', 1, 99611, 7, '1')")
+                    Db.Exec("INSERT INTO M_ZaiBumonHaifuritsu (JimushoID, NaibuID, BumonNaibuID, KamokuNaibuID, HaihusakiBumonNaibuID, Haifuritsu) VALUES ('0001', 1, 99611, 7, 99612, 1)")
+                    Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 99611, 0, '0', @p0, 7, 99611, 20000, 1, 20000, 20000)", New Date(2026, 4, 12))
+                    Dim user As New Jalnorex.Ixvorio.Framework.Data.UserContextData() With {.JimushoID = "0001", .SubSystemID = "Zai"}
+                    user.User.UserID = "zai01"
+                    user.Komonsaki.NaibuID = 1
+                    Call New Jalnorex.Ixvorio.Zai.Fw2.DataAccess.ZaiFw2ZandakaCalcLogicDac().ZandakaCalc(user, 1, 13, 0, 0, 1, 0)
+                    reports = Printed.Reports("ZaiBmHaifugakuOutputEditControl", Sub() job.Run("mnuBmHaifugakuOutput", Sub(screen)
                                                         DirectCast(screen.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
                                                         DirectCast(screen.Controls.Find("uclToOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
                                                         DirectCast(screen.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
                                                         BMenuJob.Press(screen, 9)
-                                                    End Sub)
+                                                    End Sub))
                 Finally
+                    Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99611")
+                    Db.Exec("DELETE FROM M_ZaiBumonKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID IN (99611, 99612)")
+                    Db.Exec("DELETE FROM M_ZaiBumonHaifuHassei WHERE JimushoID = '0001' AND NaibuID = 1 AND KyotsuhiBumonNaibuID = 99611")
+                    Db.Exec("DELETE FROM M_ZaiBumonHaifuritsu WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = 99611")
+                    Db.Exec("DELETE FROM M_ZaiHaifuKijun WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = 99611")
                     Db.Exec("DELETE FROM M_ZaiBumonHaifuShukei WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = 99611")
                     Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID IN (99611, 99612)")
                 End Try
             End Sub)
         Assert.Empty(job.Errors)
-        Assert.Equal("OK 出力するデータがありません。", String.Join(" | ", job.Messages))
+        Assert.True(reports.Length = 1, String.Join(" | ", job.Messages))
+        Dim text As String = reports(0)
+        For Each shown As String In {"lblKingaku1: 共通部門", "lblKingaku2: 営業部門", "KamokuName: 支払手数料", "Kingaku1: 20,000", "Haifuritsu1: 100.00", "Kingaku2: 20,000", "Haifuritsu2: 100.00"}
+            Assert.Contains(shown, text)
+        Next
     End Sub
 
 End Class
