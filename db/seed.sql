@@ -1451,6 +1451,14 @@ SELECT K.JimushoID, K.NaibuID, 1, 3, K.KamokuCode, 0, N'0', N'P', N'0', N'0', N'
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT K.JimushoID, K.NaibuID, 1, 3, K.KamokuCode, N'1', N'0', K.KamokuNaibuID, K.KamokuCode, K.KamokuCodeChar, 1, N'zai01', N'2026-04-01'
   FROM M_ZaiKanjoKamoku AS K WHERE K.JimushoID = N'0001' AND K.NaibuID = 1 AND K.BSPLKbn = N'P';
+-- the lines of the department performance table (report number 14, 087 ZaiBmGyosekiHyokaOutputCreateLogic, its one table
+-- 1): the same lines, one per profit-and-loss account in code order (the logic adds its own closing lines 11, 12 and 50)
+INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+SELECT K.JimushoID, K.NaibuID, 14, 1, K.KamokuCode, 0, N'0', N'P', N'0', N'0', N'0', N'0', N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01'
+  FROM M_ZaiKanjoKamoku AS K WHERE K.JimushoID = N'0001' AND K.NaibuID = 1 AND K.BSPLKbn = N'P';
+INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+SELECT K.JimushoID, K.NaibuID, 14, 1, K.KamokuCode, N'1', N'0', K.KamokuNaibuID, K.KamokuCode, K.KamokuCodeChar, 1, N'zai01', N'2026-04-01'
+  FROM M_ZaiKanjoKamoku AS K WHERE K.JimushoID = N'0001' AND K.NaibuID = 1 AND K.BSPLKbn = N'P';
 -- the client's ten confirmation marks, unnamed: a new client has them (the mark screen, 003 frmZaiMsKakuninMarkInput
 -- GetData, names the rows it loaded; the journal screens' mark list skips the unnamed ones)
 INSERT INTO M_ZaiKakuninMark (JimushoID, NaibuID, KakuninMarkName, KakuninMarkNaibuID, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'', 1, N'zai01', N'2026-04-01');

@@ -9,7 +9,8 @@ Public Class ZaiFw2BumonLogic
     Inherits Jalnorex.Ixvorio.Framework.BusinessLogic.BusinessLogicBase
 
     ''' <summary>
-    ''' 部門の配下（その部門自身を含む）のうち、部門レベルが bumonLevel の部門。
+    ''' 部門の配下（その部門自身を含む）のうち、部門レベルが bumonLevel の部門。任意集計先（共通費部門区分 2）は
+    ''' 階層を持たず、任意集計先設定（M_ZaiBumonHaifuShukei）で集計する部門がその配下。
     ''' 部門が登録されていなければ空のデータセット。
     ''' </summary>
     ''' <param name="userContext">ユーザーコンテキスト</param>
@@ -18,10 +19,11 @@ Public Class ZaiFw2BumonLogic
     Public Function GetChildBumon(ByVal userContext As UserContextData, ByVal bumonNaibuID As Integer, ByVal bumonLevel As String) As CmmZaiKomonsakiBumonInfoData
         Dim all As CmmZaiKomonsakiBumonInfoData = DirectCast(New CmmZaiKomonsakiBumonInfoDac().SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID), CmmZaiKomonsakiBumonInfoData)
         Dim result As New CmmZaiKomonsakiBumonInfoData
+        Dim shukei() As DataRow = New Zai.Fw2.DataAccess.ZaiFw2BumonHaifuShukeiDac().SelectInfoFw2KyotsuhiBumon(userContext.JimushoID, userContext.Komonsaki.NaibuID, "2").Tables(0).Select("BumonNaibuID = " & bumonNaibuID)
 
         For Each row As CmmZaiKomonsakiBumonInfoData.M_CmmZaiKomonsakiBumonInfoRow In all.M_CmmZaiKomonsakiBumonInfo
             If Not bumonLevel.Equals(Convert.ToString(row("BumonLevel"))) Then Continue For
-            If IsUnder(all, row, bumonNaibuID) Then
+            If IsUnder(all, row, bumonNaibuID) OrElse shukei.Any(Function(s) CInt(s("HaihusakiBumonNaibuID")) = row.BumonNaibuID) Then
                 result.M_CmmZaiKomonsakiBumonInfo.ImportRow(row)
             End If
         Next

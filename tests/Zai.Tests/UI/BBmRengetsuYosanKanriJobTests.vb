@@ -105,4 +105,48 @@ Public Class BBmRengetsuYosanKanriJobTests
         Next
     End Sub
 
+    ''' <summary>
+    ''' 05-55 業績評価表 (mnuBmGyosekiHyokaOutput): an aggregation department (G1, kind 2 as 05-33 stores it, level 1) that
+    ''' sums a department (A2, as its 設定 links it) and an April voucher of 6,060 on A2 (its balances recalculated as saving
+    ''' a voucher does). April typed, the screen's first choice (the aggregation departments), PDF chosen: F9 prints G1's page
+    ''' with A2's column and 支払手数料's 6,060 (6 thousand) on its seeded line (report 14); G1's own column, with no figures,
+    ''' is left out as the logic leaves such columns out.
+    ''' </summary>
+    <Fact>
+    Public Sub PerformanceTablePrintsTheAggregatedDepartmentsVoucher()
+        Dim job As New BMenuJob(Function(f) False)
+        Dim reports As String() = Nothing
+        ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}},
+            Sub()
+                Try
+                    Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 99621, 'G1', N'集計部門', '', '2', '1', '0', '0', 1)")
+                    Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 99622, 'A2', N'第二部門', '', '0', '0', '0', '0', 2)")
+                    Db.Exec("INSERT INTO M_ZaiBumonHaifuShukei (JimushoID, NaibuID, BumonNaibuID, HaihusakiBumonNaibuID, BumonCode, KyotsuhiBumon) VALUES ('0001', 1, 99621, 99622, 'G1', '2')")
+                    Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 99621, 0, '0', @p0, 7, 99622, 6060, 1, 6060, 6060)", New Date(2026, 4, 12))
+                    Dim user As New Jalnorex.Ixvorio.Framework.Data.UserContextData() With {.JimushoID = "0001", .SubSystemID = "Zai"}
+                    user.User.UserID = "zai01"
+                    user.Komonsaki.NaibuID = 1
+                    Call New Jalnorex.Ixvorio.Zai.Fw2.DataAccess.ZaiFw2ZandakaCalcLogicDac().ZandakaCalc(user, 1, 13, 0, 0, 1, 0)
+                    reports = Printed.Reports("ZaiBmGyosekiHyokaOutputEditControl", Sub() job.Run("mnuBmGyosekiHyokaOutput", Sub(screen)
+                                                        DirectCast(screen.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                                        DirectCast(screen.Controls.Find("uclToOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                                        DirectCast(screen.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                                        BMenuJob.Press(screen, 9)
+                                                    End Sub))
+                Finally
+                    Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99621")
+                    Db.Exec("DELETE FROM M_ZaiBumonKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID IN (99621, 99622)")
+                    Db.Exec("DELETE FROM M_ZaiBumonHaifuShukei WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = 99621")
+                    Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID IN (99621, 99622)")
+                End Try
+            End Sub)
+        Assert.Empty(job.Errors)
+        Assert.True(reports.Length = 1, String.Join(" | ", job.Messages))
+        Dim text As String = reports(0)
+        Assert.Contains("BumonName(1): 第二部門", text)
+        Assert.Contains("KamokuName(741): 支払手数料", text)
+        ' In thousand yen, the output style's unit.
+        Assert.Matches("TogetsuKingaku1\(741\): +6\s", text)
+    End Sub
+
 End Class
