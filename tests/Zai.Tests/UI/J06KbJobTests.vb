@@ -228,6 +228,32 @@ Public Class J06KbJobTests
     End Sub
 
     ''' <summary>
+    ''' 06-41 with 資金繰りと自己金融力No2 ticked on 出力様式 (F6, the list's fifth check box, 閉じる): April typed, PDF chosen,
+    ''' F9 prints it after the cover (it read the deposit and receivable totals and the cash-and-deposits range by element
+    ''' id). The output style is put back after.
+    ''' </summary>
+    <Fact>
+    Public Sub CashFlowNo2TickedOnTheStyleIsPrinted()
+        Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
+        Try
+            result = J02GtOutputJobTests.Print("mnuKbKeieiBunsekiOutput", "ZaiKbKeieiBunsekiOutputEdit", "uclFromOutputMonth uclToOutputMonth",
+                                               Sub(screen) BMenuJob.Press(screen, 6),
+                                               Function(f)
+                                                   If f.Name <> "frmZaiFw2PrintStyleInput" Then Return False
+                                                   BMenuJob.Click(f.Controls.Find("shtKeieiBunsekiOutputList", True).Single(), 1, 4)
+                                                   BMenuJob.Press(f, 12)
+                                                   Return True
+                                               End Function)
+        Finally
+            PMsPage01JobTests.Exec("UPDATE M_ZaiOutputStyle SET KbShikinguri2OutputKbn = NULL WHERE JimushoID = '0001' AND NaibuID = 1")
+        End Try
+        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
+        Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
+        Assert.Contains("Form ZaiKbShikinguriJikokinyu2", result.Text)
+        Assert.Matches("Kingaku3\(1\):\s+110", result.Text)
+    End Sub
+
+    ''' <summary>
     ''' 06-45 ローカルベンチマーク: the list offers its report, so F9 asks no report of the user but where to save the book
     ''' (a path typed into the save dialog), and writes the book there from its workbook template (the plain one shipped in
     ''' Crf/Zai/0, README): the client's name beside its caption on the input sheet, the periods' figures under theirs.
