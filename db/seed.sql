@@ -1695,7 +1695,10 @@ INSERT INTO M_ZaiChohyoHyoKbn (JimushoID, ChohyoNumber, HyoKbn, HyoKbnName, Last
 -- 販管費の内訳 before it, empty: the name 13-61 hides for report 1 of a service business), the table the project
 -- statements read their cost lines from (086 ZaiPjSonnekiOutputCreateLogic, ZaiPjHaifugakuOutputCreateLogic; 13-61 puts
 -- accounts on a line, it makes no line): one line, a number no other line of report 1 has (the project budget matches
--- lines by number across tables 3-5), holding the purchase account 611
+-- lines by number across tables 3-5), holding a manufacturing-cost account of its own, 811 材料仕入高 (as 611, but under
+-- the materials' element RangeZairyohi 61 and totalled into 当期製造原価), in this table alone: the statements of report 1
+-- (046 ZaiGtRengetsuSonneki / NikiHikaku* OutputCreateLogic) print table 5 after the income statement as its cost
+-- report, so a line of 611, which table 3 holds, printed 仕入高 twice
 INSERT INTO M_ZaiChohyoHyoKbn (JimushoID, ChohyoNumber, HyoKbn, HyoKbnName, LastUpdateUserID, LastUpdateTime) VALUES
        (N'0001', 1, N'4', N'販管費の内訳', N'zai01', N'2026-04-01'),
        (N'0001', 1, N'5', N'製造原価報告書', N'zai01', N'2026-04-01');
@@ -1712,10 +1715,11 @@ INSERT INTO M_ZaiChohyoHyoKbn (JimushoID, ChohyoNumber, HyoKbn, HyoKbnName, Last
        (N'0001', 10, N'4', N'負債', N'zai01', N'2026-04-01'),
        (N'0001', 12, N'1', N'限界利益推移表', N'zai01', N'2026-04-01'),
        (N'0001', 14, N'1', N'部門別業績評価表', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKanjoKamoku (JimushoID, NaibuID, KamokuNaibuID, ShiyoKbn, KamokuCode, KamokuCodeChar, KamokuName, HyojiName, Furigana, KubunHenkoKbn, YosoKbn, KariKashiKbn, BSPLKbn, TotalHyoKbn, TotalGyoKbn, TotalLevelKbn, TotalSeifuKbn, ShukeisakiNaibuID, BumonShiyoKbn, ProjectShiyoKbn, KazeiKbn, ZeirituKbn, ZeiritsuHenkoKbn, InputKbn, SeikyuKbn, GokeiTenkiKbn, HojoShiyoKbn, SpaceHojoShiyoKbn, HojoNameTenkiKbn, HojoMeisaiOutputKbn, GuideDispKbn, ShuyoChangeKbn, LastUpdateUserID, LastUpdateTime, TokureiName) VALUES (N'0001', 1, 25, N'1', 811, N'811', N'材料仕入高', N'材料仕入高', N'', 0, N'61', N'0', N'P', N'0', 0, 0, N'0', 15, 1, 0, 40, N'5', N'0', N'1', N'1', 0, 0, 0, 0, 0, N'1', 0, N'zai01', N'2026-04-01', N'');
 INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
   VALUES (N'0001', 1, 1, 5, 1, 0, N'0', N'P', N'0', N'0', N'0', N'0', N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
-  VALUES (N'0001', 1, 1, 5, 1, N'1', N'0', 6, 611, N'611', 1, N'zai01', N'2026-04-01');
+  VALUES (N'0001', 1, 1, 5, 1, N'1', N'0', 25, 811, N'811', 1, N'zai01', N'2026-04-01');
 -- the e-Tax accounts of the CSV closing statements (M_ZaiEtaxKanjoKamoku, 032 ZaiKsCSVKessanshoBusinessLogic and 006
 -- frmZaiKsCSVKessanshoMappingInput): the plainest list for industry 10 (一般商工業, the mapping screen's combo), the
 -- balance sheet's categories A.., the income statement's D.., each headed by its InputNumber 0 row (the screen's tree root);

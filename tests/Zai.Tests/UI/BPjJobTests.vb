@@ -5,11 +5,12 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' The project-cost jobs of 062 (page 15, mnuPj*), behind the project-cost option licence (licenseInfo(1), which the
 ''' seed doesn't grant): each opened as the menu opens it once the licence is granted, on the seeded client. Where a job
 ''' needs a project, the test writes what its user sets up first: the project B62 (a project department, KyotsuhiBumon
-''' 5, with its dates), 仕入高 (611) made a project account of the cost element 材料費 (an element Zairyohi of its own,
-''' M_ZaiYosoShikibetsu, on a total account 材料費 that 611 totals into: the seed names no cost elements) and, where
-''' figures are read, the project's budget of 50,000 on 611 and its April purchase of 8,800; for the allocation, the
+''' 5, with its dates), 材料仕入高 (811, the seed's manufacturing-cost account) made a project account of the cost element
+''' 材料費 (an element Zairyohi of its own, M_ZaiYosoShikibetsu, on a total account 材料費 that 811 totals into: the seed
+''' names no cost elements) and, where figures are read, the project's budget of 50,000 on 811 and its April purchase of
+''' 8,800; for the allocation, the
 ''' indirect-cost department B63 with its own April purchase and its rate to B62 (the test's own: no screen writes a rate).
-''' The profit-and-loss and allocation sheets print the seed's line of 611 in their cost table (report 1, table 5). All of
+''' The profit-and-loss and allocation sheets print the seed's line of 811 in their cost table (report 1, table 5). All of
 ''' it, and what the jobs store, is removed at the end.
 ''' </summary>
 <Collection("Database")>
@@ -83,9 +84,9 @@ Public Class BPjJobTests
                                                                 Application.DoEvents()
                                                             End Sub, behindCheck:=True)
                                Assert.Empty(job.Errors)
-                               Assert.Equal("611", listed)
-                               ' Account 6 (611), current period, month 0 (the opening row), on the debit side of a debit account.
-                               Assert.Equal("6 1 0 70000 0", Db.Scalar("SELECT CAST(KamokuNaibuID AS nvarchar(9)) + ' ' + KiKbn + ' ' + CAST(Tsukisu AS nvarchar(9)) + ' ' + CAST(CAST(KarikataHasseiGaku AS int) AS nvarchar(20)) + ' ' + CAST(CAST(KashikataHasseiGaku AS int) AS nvarchar(20)) FROM M_ZaiProjectKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID))
+                               Assert.Equal("811", listed)
+                               ' Account 25 (811), current period, month 0 (the opening row), on the debit side of a debit account.
+                               Assert.Equal("25 1 0 70000 0", Db.Scalar("SELECT CAST(KamokuNaibuID AS nvarchar(9)) + ' ' + KiKbn + ' ' + CAST(Tsukisu AS nvarchar(9)) + ' ' + CAST(CAST(KarikataHasseiGaku AS int) AS nvarchar(20)) + ' ' + CAST(CAST(KashikataHasseiGaku AS int) AS nvarchar(20)) FROM M_ZaiProjectKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID))
                            End Sub)
     End Sub
 
@@ -95,7 +96,7 @@ Public Class BPjJobTests
         WithProject(True, Sub()
                               job.Run("mnuPjKeisan", Sub(screen) BMenuJob.Press(screen, 10), behindCheck:=True)
                               Assert.Empty(job.Errors)
-                              Assert.Equal(8800D, CDec(Db.Scalar("SELECT SUM(KarikataHasseiGaku) FROM M_ZaiProjectKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0 AND KamokuNaibuID = 6 AND KiKbn = '1' AND Tsukisu = 1", BumonNaibuID)))
+                              Assert.Equal(8800D, CDec(Db.Scalar("SELECT SUM(KarikataHasseiGaku) FROM M_ZaiProjectKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0 AND KamokuNaibuID = 25 AND KiKbn = '1' AND Tsukisu = 1", BumonNaibuID)))
                           End Sub)
     End Sub
 
@@ -119,7 +120,7 @@ Public Class BPjJobTests
     End Sub
 
     ''' <summary>The project profit-and-loss sheet (frmZaiPjSonnekiOutput), April printed after the cost calculation: its user's
-    ''' report line (611, in the seed's cost table) shows the project's April purchase in the project's column.</summary>
+    ''' report line (811, in the seed's cost table) shows the project's April purchase in the project's column.</summary>
     <Fact>
     Public Sub SonnekiOutputPrintsTheProjectsPurchaseOnItsLine()
         Dim job As New BMenuJob(Function(f) False)
@@ -130,13 +131,13 @@ Public Class BPjJobTests
                                                                                          End Sub))
         Assert.Empty(job.Errors)
         Dim text As String = Assert.Single(reports)
-        Assert.Matches(" KamokuName: 仕入高", text)
+        Assert.Matches(" KamokuName: 材料仕入高", text)
         Assert.Matches(" PjCode1: B62", text)
         Assert.Matches(New System.Text.RegularExpressions.Regex(" HasseiKin1: 8,800\r?$", System.Text.RegularExpressions.RegexOptions.Multiline), text)
     End Sub
 
     ''' <summary>The indirect-cost allocation sheet (frmZaiPjHaifugakuOutput), April printed: the April purchase of the
-    ''' indirect-cost department B63, allocated wholly to the project B62 (the test's rate), on the seed's line of 611
+    ''' indirect-cost department B63, allocated wholly to the project B62 (the test's rate), on the seed's line of 811
     ''' under the department's own column and the project's.</summary>
     <Fact>
     Public Sub HaifugakuOutputPrintsTheAllocatedPurchaseOnItsLine()
@@ -148,7 +149,7 @@ Public Class BPjJobTests
                                    ' The rate is the test's own setup: no screen writes M_ZaiProjectHaifuRitsu (031's year-end transfer,
                                    ' ZaiTransferLogic.UpdateZaiProjectHaifuRitsu, only carries next year's rates over, and nothing starts it).
                                    Db.Exec("INSERT INTO M_ZaiProjectHaifuRitsu (JimushoID, NaibuID, KiKbn, KansetsuhiNaibuID, BumonNaibuID, Tsukisu, HaifuRitsu, HaifuRitsuKessanNashi, HasuFutan, HasuFutanKessanNashi, HaifuKijunGaku, HaifuKijunGakuKessanNashi) VALUES ('0001', 1, '1', @p0, @p1, 1, 1, 1, 0, 0, 0, 0)", KansetsuhiNaibuID, BumonNaibuID)
-                                   Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 6, @p2, 8800, 1, 8800, 8800)",
+                                   Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 25, @p2, 8800, 1, 8800, 8800)",
                                            SerialNumber + 1, New Date(2026, 4, 25), KansetsuhiNaibuID)
                                    reports = Printed.Reports("ZaiPjHaifugakuOutputEdit", Sub()
                                                                                              job.Run("mnuPjKeisan", Sub(screen) BMenuJob.Press(screen, 10), behindCheck:=True)
@@ -167,7 +168,7 @@ Public Class BPjJobTests
         Dim text As String = Assert.Single(reports)
         Assert.Matches(" PjCode1: B63", text)
         Assert.Matches(" PjCode2: B62", text)
-        Assert.Matches(" KamokuName\(1\): 仕入高", text)
+        Assert.Matches(" KamokuName\(1\): 材料仕入高", text)
         ' The department's own column (what it hands out) and the project's (its share, the whole: rate 100).
         Assert.Matches(New System.Text.RegularExpressions.Regex(" Kingaku1\(1\): +8,800\r?$", System.Text.RegularExpressions.RegexOptions.Multiline), text)
         Assert.Matches(New System.Text.RegularExpressions.Regex(" Haifuritsu2: 100\r?$", System.Text.RegularExpressions.RegexOptions.Multiline), text)
@@ -225,7 +226,7 @@ Public Class BPjJobTests
         Assert.Equal(before, Db.Scalar("SELECT ChohyoNameYosan FROM M_ZaiProjectChohyoName WHERE JimushoID = '0001' AND NaibuID = 1"))
     End Sub
 
-    ''' <summary>The budget job (frmZaiPjYosanInput): an amount typed on 611 is stored as the screen closes and shown again.</summary>
+    ''' <summary>The budget job (frmZaiPjYosanInput): an amount typed on 811 is stored as the screen closes and shown again.</summary>
     <Fact>
     Public Sub YosanInputKeepsTheTypedBudgetOfTheProject()
         Dim shown As String = Nothing
@@ -238,7 +239,7 @@ Public Class BPjJobTests
                                                                   Validated(code)
                                                                   Dim sheet = Find(Of JalnorexSheetEx)(screen, "shtProjectYosan")
                                                                   For row As Integer = 0 To sheet.MaxRows - 1
-                                                                      If sheet(0, row).Text <> "611" Then Continue For
+                                                                      If sheet(0, row).Text <> "811" Then Continue For
                                                                       If typing Then
                                                                           sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(2, row)
                                                                           sheet.EditState = True
@@ -254,7 +255,7 @@ Public Class BPjJobTests
                                                               End Sub, behindCheck:=True)
                                Next
                                Assert.Empty(job.Errors)
-                               Assert.Equal(60000D, CDec(Db.Scalar("SELECT YosanGaku FROM M_ZaiProjectYosan WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0 AND KamokuNaibuID = 6", BumonNaibuID)))
+                               Assert.Equal(60000D, CDec(Db.Scalar("SELECT YosanGaku FROM M_ZaiProjectYosan WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0 AND KamokuNaibuID = 25", BumonNaibuID)))
                                Assert.Equal("60,000", shown)
                            End Sub)
     End Sub
@@ -299,17 +300,17 @@ Public Class BPjJobTests
     ''' <summary>Writes the project (and, with figures, its budget and April purchase), runs the body, removes them and what the jobs stored.</summary>
     Private Shared Sub WithProject(withFigures As Boolean, body As Action)
         Dim balances As Integer = CInt(Db.Scalar("SELECT COUNT(*) FROM M_ZaiKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1"))
-        Dim yoso As Object = Db.Scalar("SELECT YosoKbn FROM M_ZaiKanjoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 6")
-        Dim shukeisaki As Object = Db.Scalar("SELECT ShukeisakiNaibuID FROM M_ZaiKanjoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 6")
+        Dim yoso As Object = Db.Scalar("SELECT YosoKbn FROM M_ZaiKanjoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 25")
+        Dim shukeisaki As Object = Db.Scalar("SELECT ShukeisakiNaibuID FROM M_ZaiKanjoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 25")
         Try
             Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, @p0, 'B62', N'B62工事', '', '5', '0', '0', '0', 1)", BumonNaibuID)
             Db.Exec("INSERT INTO M_ZaiProjectInfo (JimushoID, NaibuID, BumonNaibuID, KaishiDate, ShuryoDate, KanseiSetteiKbn, BumonCode) VALUES ('0001', 1, @p0, @p1, @p2, 0, 'B62')", BumonNaibuID, New Date(2026, 4, 1), New Date(2027, 3, 31))
             Db.Exec("INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn) VALUES ('0001', 1, 'Zairyohi', 'Z9', '1')")
             Db.Exec("INSERT INTO M_ZaiGokeiKamoku (JimushoID, NaibuID, GokeiNaibuID, GokeiCode, GokeiCodeChar, GokeiName, HyojiName, YosoKbn, KariKashiKbn, BSPLKbn, ShiyoKbn, HyoKbn, GyoKbn, LevelKbn, SeifuKbn, ShukeisakiNaibuID, BumonShiyoKbn, ProjectShiyoKbn) VALUES ('0001', 1, @p0, @p0, '9962', N'材料費', N'材料費', 'Z9', '0', 'P', '1', 0, 0, '0', '0', 0, 0, 1)", GokeiNaibuID)
-            Db.Exec("UPDATE M_ZaiKanjoKamoku SET ProjectShiyoKbn = 1, YosoKbn = 'Z9', ShukeisakiNaibuID = @p0 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 6", GokeiNaibuID)
+            Db.Exec("UPDATE M_ZaiKanjoKamoku SET ProjectShiyoKbn = 1, YosoKbn = 'Z9', ShukeisakiNaibuID = @p0 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 25", GokeiNaibuID)
             If withFigures Then
-                Db.Exec("INSERT INTO M_ZaiProjectYosan (JimushoID, NaibuID, BumonNaibuID, KamokuNaibuID, YosanGaku) VALUES ('0001', 1, @p0, 6, 50000)", BumonNaibuID)
-                Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 6, @p2, 8800, 1, 8800, 8800)",
+                Db.Exec("INSERT INTO M_ZaiProjectYosan (JimushoID, NaibuID, BumonNaibuID, KamokuNaibuID, YosanGaku) VALUES ('0001', 1, @p0, 25, 50000)", BumonNaibuID)
+                Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 25, @p2, 8800, 1, 8800, 8800)",
                         SerialNumber, New Date(2026, 4, 25), BumonNaibuID)
             End If
             body()
@@ -319,7 +320,7 @@ Public Class BPjJobTests
                 Db.Exec("DELETE FROM " & table & " WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID)
             Next
             If balances = 0 Then Db.Exec("DELETE FROM M_ZaiKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1")
-            Db.Exec("UPDATE M_ZaiKanjoKamoku SET ProjectShiyoKbn = 0, YosoKbn = @p0, ShukeisakiNaibuID = @p1 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 6", yoso, shukeisaki)
+            Db.Exec("UPDATE M_ZaiKanjoKamoku SET ProjectShiyoKbn = 0, YosoKbn = @p0, ShukeisakiNaibuID = @p1 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 25", yoso, shukeisaki)
             Db.Exec("DELETE FROM M_ZaiGokeiKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND GokeiNaibuID = @p0", GokeiNaibuID)
             Db.Exec("DELETE FROM M_ZaiYosoShikibetsu WHERE JimushoID = '0001' AND NaibuID = 1 AND YosoShikibetsuID = 'Zairyohi' AND YosoKbn = 'Z9'")
         End Try

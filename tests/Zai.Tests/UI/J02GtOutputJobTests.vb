@@ -164,6 +164,32 @@ Public Class J02GtOutputJobTests
         If total IsNot Nothing Then Assert.Matches(New Regex(total), result.Text)
     End Sub
 
+    ''' <summary>02-55, 02-60 and 02-62 with an April purchase besides the sale (仕入高 22,000 from 普通預金): the income
+    ''' statement prints 仕入高 on its one line, not again in the cost report after it (report 1's table 5).</summary>
+    <Theory>
+    <InlineData("mnuGtNikiHikakuShisanhyoOutput", "ZaiGtNikiHikakuShisanhyoOutputEditControl")>
+    <InlineData("mnuGtRengetsuSonnekiOutput", "ZaiGtRengetsuSonnekiOutputEditControl")>
+    <InlineData("mnuGtNikiHikakuSonnekiOutput", "ZaiGtNikiHikakuSonnekiOutputEditControl")>
+    Public Sub StatementsPrintAPurchaseOnItsOneLine(menuID As String, reportClass As String)
+        Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
+                          "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
+                          "VALUES ('0001', 1, @p0, 0, '0', 902, @p1, 6, 0, 22000, 22000, 0, 0, '0', '0', 0, '2', 2, 0, 22000, 22000, 0, 0, '0', '0', 0, '2', 22000, N'J02仕入', 0, 1)",
+                     SerialNumber + 1, New Date(2026, 4, 12))
+                result = Print(menuID, reportClass, "uclFromOutputMonth uclToOutputMonth")
+            Finally
+                Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber + 1)
+            End Try
+        End Using
+        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
+        Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
+        Assert.Contains("22,000", result.Text)
+        Assert.Equal(1, Regex.Matches(result.Text, " KamokuName: 仕入高\r?$", RegexOptions.Multiline).Count)
+    End Sub
+
     ''' <summary>
     ''' 02-52 on B5 blank paper without voucher numbers, chosen on its 出力様式 (F6, 用紙の種類 and 伝票番号 出力しない): the
     ''' ledger prints on its B5 second form, 普通預金's line as on A4. The style is put back at the end.

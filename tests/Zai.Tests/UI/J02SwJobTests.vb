@@ -154,7 +154,7 @@ Public Class J02SwJobTests
     ''' <summary>
     ''' 02-31 with the account guide shown (the client's 機能選択 setting): at the debit account box of a voucher typed key by
     ''' key (No. 78, 4/10) the 勘定科目一覧 lists each group's first account, code and name, under its label (資産科目 111 現金,
-    ''' 負債・純資産科目 311 買掛金, 費用科目 611 仕入高, 収益科目 511 売上高), with no header row of its own.
+    ''' 負債・純資産科目 311 買掛金, 費用科目 611 仕入高, 収益科目 511 売上高, 製造科目 811 材料仕入高), with no header row of its own.
     ''' </summary>
     <Fact>
     Public Sub AccountGuideListsTheAccountsUnderTheirGroups()
@@ -177,7 +177,7 @@ Public Class J02SwJobTests
             Db.Exec("DELETE FROM T_FwkExclusion WHERE JimushoID = '0001' AND NaibuID = 1 AND DetailesFuncID = 'ZaiF'")
         End Try
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
-        Assert.Equal("資産科目=111,資産科目=現金,負債・純資産科目=311,負債・純資産科目=買掛金,費用科目=611,費用科目=仕入高,収益科目=511,収益科目=売上高", accounts)
+        Assert.Equal("資産科目=111,資産科目=現金,負債・純資産科目=311,負債・純資産科目=買掛金,費用科目=611,費用科目=仕入高,収益科目=511,収益科目=売上高,製造科目=811,製造科目=材料仕入高", accounts)
     End Sub
 
     ''' <summary>

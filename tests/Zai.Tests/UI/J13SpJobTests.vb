@@ -41,8 +41,9 @@ Public Class J13SpJobTests
     End Sub
 
     ''' <summary>
-    ''' 13-62 科目体系変更: the family's second system (一般法人（消耗品費）, 18 accounts) chosen by its number in the list and
-    ''' F10 開始 answered Yes: the screen pressed open again shows it as the system in use, with its 18 accounts.
+    ''' 13-62 科目体系変更: the family's second system (一般法人（消耗品費）, 19 accounts) chosen by its number in the list and
+    ''' F10 開始 answered Yes: the screen pressed open again shows it as the system in use, with 18 accounts in use (its
+    ''' manufacturing-cost account 811 is left unused: the client uses no manufacturing costs).
     ''' </summary>
     <Fact>
     Public Sub StartChangesToTheChosenSystemsAccounts()
@@ -68,10 +69,12 @@ Public Class J13SpJobTests
                                               End Sub)
         Finally
             Db.Exec("DELETE FROM M_ZaiKanjoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 30")
+            ' The change marks the manufacturing-cost accounts (811) unused for a client that uses no manufacturing costs.
+            Db.Exec("UPDATE M_ZaiKanjoKamoku SET ShiyoKbn = '1' WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 25")
             Db.Exec("UPDATE M_ZaiBasicInfo SET KamokuTaikeiNaibuID = 1, KamokuTaikeiSubID = 0, KamokuTaikeiName = N'一般法人' WHERE JimushoID = '0001' AND NaibuID = 1")
         End Try
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
-        Assert.Equal("一般法人（消耗品費） 18", chosen)
+        Assert.Equal("一般法人（消耗品費） 19", chosen)
         Assert.Contains(job.Messages, Function(m) m.Contains("処理が終了しました。"))
         Assert.Equal("一般法人（消耗品費） 18", inUse)
     End Sub

@@ -78,7 +78,7 @@ Public Class M4BmYosanInputJobTests
         Assert.Empty(job.Errors)
         Assert.Equal("511", typedCode)
         Assert.Equal("1 前期実績推定値", bases)
-        Assert.Equal(3, quoted)
+        Assert.Equal(4, quoted)
         Assert.Equal(New String() {"511 1 10000 10000"}, stored.ToArray())
     End Sub
 

@@ -288,7 +288,7 @@ Public Class PMsPage01JobTests
             Exec("DELETE FROM M_ZaiYosan WHERE JimushoID = '0001' AND NaibuID = 1")
         End Try
         Assert.Empty(job.Errors)
-        Assert.Equal("511,611,741,621,631", listed)
+        Assert.Equal("511,611,741,621,631,811", listed)
         Assert.Equal(12345D, CDec(stored))
     End Sub
 
