@@ -341,6 +341,10 @@ UPDATE M_ZaiOutputStyle SET MotoPaperKbn = N'0' WHERE JimushoID = N'0001' AND Na
 -- the management analysis (06-41 frmZaiKbKeieiBunsekiOutput lists only the reports its output style ticks, 058
 -- frmZaiFw2KeieiBunsekiOutputList): its cover (named, with the list of reports) and the business survey, closing entries included
 UPDATE M_ZaiOutputStyle SET KbHyoshiOutputKbn = 1, KbHyoshiName = N'経営分析資料', KbHyoshiIchiranOutput = 1, KbEigyoShirabeOutputKbn = 1, KbEigyoShirabeKessanShiwakeKbn = 1 WHERE JimushoID = N'0001' AND NaibuID = 1;
+-- and the monthly income statement's style (058 frmZaiFw2RengetsuSonnekihyoYoshikiSettei, no choice preset): the sales
+-- statement output, the manufacturing one not, actual amounts ('0' 実績), closing entries included; NULL left 026
+-- ZaiKbRengetsuSonnekihyoOutputCreateLogic.MakeMeisaiData no table to print and the style page refused to save
+UPDATE M_ZaiOutputStyle SET KbRengetsuSonnekiEigyoOutput = 1, KbRengetsuSonnekiSeizoOutput = 0, KbRengetsuSonnekiKingakuShurui = N'0', KbRengetsuSonnekiKessanShiwakeKbn = 1 WHERE JimushoID = N'0001' AND NaibuID = 1;
 -- the closing statements' cover design at the design screen's first choice (058 frmZaiFw2KessanYoshikiDesignSelect, design 0,
 -- which 004 ZaiKsKessanshoHyoshiOutputEditSub prints with no logo picture); NULL made it load the picture 'KsHyoshiP.JPG', in no part
 UPDATE M_ZaiOutputStyle SET KessanshoHyoshiDesignKbn = N'0' WHERE JimushoID = N'0001' AND NaibuID = 1;
@@ -1480,6 +1484,21 @@ SELECT K.JimushoID, K.NaibuID, 14, 1, K.KamokuCode, 0, N'0', N'P', N'0', N'0', N
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT K.JimushoID, K.NaibuID, 14, 1, K.KamokuCode, N'1', N'0', K.KamokuNaibuID, K.KamokuCode, K.KamokuCodeChar, 1, N'zai01', N'2026-04-01'
   FROM M_ZaiKanjoKamoku AS K WHERE K.JimushoID = N'0001' AND K.NaibuID = 1 AND K.BSPLKbn = N'P';
+-- the lines of the monthly income statement (report number 13, 026 ZaiKbRengetsuSonnekihyoOutputCreateLogic, 06-41's
+-- 月次損益計算表; its table 1 the sales statement): the form's lines are fixed slots (075
+-- ZaiKbRengetsuSonnekihyoEigyoOutputEdit names the accounts of lines 1-6, 8-14 and 17-45; the logic marks lines 1-7 as
+-- sales, 026 GetCheck), so each profit-and-loss account stands in the first slot of its kind: 売上高 line 1, the cost
+-- accounts 期首商品棚卸高, 仕入高, 期末商品棚卸高 lines 8-10, 支払手数料 line 17
+INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+SELECT K.JimushoID, K.NaibuID, 13, 1, L.Renban, 0, N'0', N'P', N'0', N'0', N'0', N'0', N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01'
+  FROM M_ZaiKanjoKamoku AS K
+ INNER JOIN (SELECT 511 AS KamokuCode, 1 AS Renban UNION ALL SELECT 621, 8 UNION ALL SELECT 611, 9 UNION ALL SELECT 631, 10 UNION ALL SELECT 741, 17) AS L ON L.KamokuCode = K.KamokuCode
+ WHERE K.JimushoID = N'0001' AND K.NaibuID = 1;
+INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+SELECT K.JimushoID, K.NaibuID, 13, 1, L.Renban, N'1', N'0', K.KamokuNaibuID, K.KamokuCode, K.KamokuCodeChar, 1, N'zai01', N'2026-04-01'
+  FROM M_ZaiKanjoKamoku AS K
+ INNER JOIN (SELECT 511 AS KamokuCode, 1 AS Renban UNION ALL SELECT 621, 8 UNION ALL SELECT 611, 9 UNION ALL SELECT 631, 10 UNION ALL SELECT 741, 17) AS L ON L.KamokuCode = K.KamokuCode
+ WHERE K.JimushoID = N'0001' AND K.NaibuID = 1;
 -- the client's ten confirmation marks, unnamed: a new client has them (the mark screen, 003 frmZaiMsKakuninMarkInput
 -- GetData, names the rows it loaded; the journal screens' mark list skips the unnamed ones)
 INSERT INTO M_ZaiKakuninMark (JimushoID, NaibuID, KakuninMarkName, KakuninMarkNaibuID, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'', 1, N'zai01', N'2026-04-01');

@@ -254,6 +254,33 @@ Public Class J06KbJobTests
     End Sub
 
     ''' <summary>
+    ''' 06-41 with 月次損益計算表 ticked on 出力様式 (F6, the list's ninth check box, 閉じる): April typed, PDF chosen, F9 prints
+    ''' it after the cover with the typed sale (110 thousand yen) on its 売上高 line in April's column (its lines are report
+    ''' 13's). The output style is put back after.
+    ''' </summary>
+    <Fact>
+    Public Sub MonthlyIncomeStatementTickedOnTheStyleIsPrinted()
+        Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
+        Try
+            result = J02GtOutputJobTests.Print("mnuKbKeieiBunsekiOutput", "ZaiKbKeieiBunsekiOutputEdit", "uclFromOutputMonth uclToOutputMonth",
+                                               Sub(screen) BMenuJob.Press(screen, 6),
+                                               Function(f)
+                                                   If f.Name <> "frmZaiFw2PrintStyleInput" Then Return False
+                                                   BMenuJob.Click(f.Controls.Find("shtKeieiBunsekiOutputList", True).Single(), 1, 8)
+                                                   BMenuJob.Press(f, 12)
+                                                   Return True
+                                               End Function)
+        Finally
+            PMsPage01JobTests.Exec("UPDATE M_ZaiOutputStyle SET KbRengetsuSonnekiOutputKbn = NULL WHERE JimushoID = '0001' AND NaibuID = 1")
+        End Try
+        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
+        Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
+        Assert.Contains("Form ZaiKbRengetsuSonnekihyoEigyo", result.Text)
+        Assert.Matches("KamokuName\(1\):\s+売上高", result.Text)
+        Assert.Matches("Kingaku1\(1\):\s+110", result.Text)
+    End Sub
+
+    ''' <summary>
     ''' 06-45 ローカルベンチマーク: the list offers its report, so F9 asks no report of the user but where to save the book
     ''' (a path typed into the save dialog), and writes the book there from its workbook template (the plain one shipped in
     ''' Crf/Zai/0, README): the client's name beside its caption on the input sheet, the periods' figures under theirs.

@@ -102,8 +102,8 @@ Public Class U1GuideAndSettingPageTests
                                                  Dim lastPage As TreePageBase2 = Nothing
                                                  While host.CurrentPage IsNot Nothing AndAlso host.CurrentPage.Name <> pageName AndAlso host.CurrentPage IsNot lastPage
                                                      lastPage = host.CurrentPage
-                                                     ' This page is left only with one of its two statements to print (the seeded style
-                                                     ' prints neither): the user picks the sales statement, as its message asks.
+                                                     ' This page is left only with one of its two statements to print: the user keeps
+                                                     ' the sales statement (the seeded style's choice), as its message asks.
                                                      If lastPage.Name = "frmZaiFw2RengetsuSonnekihyoYoshikiSettei" Then
                                                          DirectCast(lastPage.Controls.Find("optKbRengetsuSonnekiEigyoOutput0", True).Single(), RadioButton).Checked = True
                                                      End If
