@@ -345,6 +345,10 @@ UPDATE M_ZaiOutputStyle SET KbHyoshiOutputKbn = 1, KbHyoshiName = N'経営分析
 -- statement output, the manufacturing one not, actual amounts ('0' 実績), closing entries included; NULL left 026
 -- ZaiKbRengetsuSonnekihyoOutputCreateLogic.MakeMeisaiData no table to print and the style page refused to save
 UPDATE M_ZaiOutputStyle SET KbRengetsuSonnekiEigyoOutput = 1, KbRengetsuSonnekiSeizoOutput = 0, KbRengetsuSonnekiKingakuShurui = N'0', KbRengetsuSonnekiKessanShiwakeKbn = 1 WHERE JimushoID = N'0001' AND NaibuID = 1;
+-- and the five-period summary's style (058 frmZaiFw2YoyakuGokiBSPLYoshikiSettei, no choice preset): earlier periods at their
+-- year end ('0'), indices on the previous period ('0'), closing entries included; NULL left 026
+-- ZaiKbYoyakuGokiBSPLOutputCreateLogic the four earlier periods unnamed and without amounts
+UPDATE M_ZaiOutputStyle SET KbYoyaku5kiZennnenOutput = N'0', KbYoyaku5kiSuseiKijunNen = N'0', KbYoyaku5kiKessanShiwakeKbn = 1 WHERE JimushoID = N'0001' AND NaibuID = 1;
 -- the closing statements' cover design at the design screen's first choice (058 frmZaiFw2KessanYoshikiDesignSelect, design 0,
 -- which 004 ZaiKsKessanshoHyoshiOutputEditSub prints with no logo picture); NULL made it load the picture 'KsHyoshiP.JPG', in no part
 UPDATE M_ZaiOutputStyle SET KessanshoHyoshiDesignKbn = N'0' WHERE JimushoID = N'0001' AND NaibuID = 1;
@@ -1498,6 +1502,18 @@ INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Gyo
 SELECT K.JimushoID, K.NaibuID, 13, 1, L.Renban, N'1', N'0', K.KamokuNaibuID, K.KamokuCode, K.KamokuCodeChar, 1, N'zai01', N'2026-04-01'
   FROM M_ZaiKanjoKamoku AS K
  INNER JOIN (SELECT 511 AS KamokuCode, 1 AS Renban UNION ALL SELECT 621, 8 UNION ALL SELECT 611, 9 UNION ALL SELECT 631, 10 UNION ALL SELECT 741, 17) AS L ON L.KamokuCode = K.KamokuCode
+ WHERE K.JimushoID = N'0001' AND K.NaibuID = 1;
+-- the lines of the five-period summary B/S and P/L (report number 11, 026 ZaiKbYoyakuGokiBSPLOutputCreateLogic, 06-41's
+-- 要約5期B/S及びP/L; its table 1, lines 1-48 each printed with its name, 075 ZaiKbYoyakuGokiBSPLOutputEdit): 売掛金 line 1, 売上高 line 2
+INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+SELECT K.JimushoID, K.NaibuID, 11, 1, L.Renban, 0, N'0', K.BSPLKbn, N'0', N'0', N'0', N'0', N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01'
+  FROM M_ZaiKanjoKamoku AS K
+ INNER JOIN (SELECT 135 AS KamokuCode, 1 AS Renban UNION ALL SELECT 511, 2) AS L ON L.KamokuCode = K.KamokuCode
+ WHERE K.JimushoID = N'0001' AND K.NaibuID = 1;
+INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+SELECT K.JimushoID, K.NaibuID, 11, 1, L.Renban, N'1', N'0', K.KamokuNaibuID, K.KamokuCode, K.KamokuCodeChar, 1, N'zai01', N'2026-04-01'
+  FROM M_ZaiKanjoKamoku AS K
+ INNER JOIN (SELECT 135 AS KamokuCode, 1 AS Renban UNION ALL SELECT 511, 2) AS L ON L.KamokuCode = K.KamokuCode
  WHERE K.JimushoID = N'0001' AND K.NaibuID = 1;
 -- the client's ten confirmation marks, unnamed: a new client has them (the mark screen, 003 frmZaiMsKakuninMarkInput
 -- GetData, names the rows it loaded; the journal screens' mark list skips the unnamed ones)

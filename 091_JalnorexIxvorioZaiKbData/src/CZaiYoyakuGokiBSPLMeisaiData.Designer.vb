@@ -585,7 +585,7 @@ Partial Public Class CZaiYoyakuGokiBSPLMeisaiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiYoyakuGokiBSPLMeisaiRow(ByVal HyoKbn As Integer, ByVal GyoRenban As Integer, ByVal GyoKbn As Integer, ByVal KamokuName As String, ByVal Kakko1 As String, ByVal Kakko2 As String, ByVal Kingaku1 As Decimal, ByVal Koseihi1 As String, ByVal Susei1 As String, ByVal Kingaku2 As Decimal, ByVal Koseihi2 As String, ByVal Susei2 As String, ByVal Kingaku3 As Decimal, ByVal Koseihi3 As String, ByVal Susei3 As String, ByVal Kingaku4 As Decimal, ByVal Koseihi4 As String, ByVal Susei4 As String, ByVal Kingaku5 As Decimal, ByVal Koseihi5 As String, ByVal Susei5 As String, ByVal Kingaku6 As Decimal, ByVal Hiritsu As Decimal, ByVal KasenKbn As String) As C_ZaiYoyakuGokiBSPLMeisaiRow
+        Public Overloads Function AddC_ZaiYoyakuGokiBSPLMeisaiRow(ByVal HyoKbn As Integer, ByVal GyoRenban As Integer, ByVal GyoKbn As Integer, ByVal KamokuName As String, ByVal Kakko1 As String, ByVal Kakko2 As String, ByVal Kingaku1 As Decimal, ByVal Koseihi1 As Decimal, ByVal Susei1 As Decimal, ByVal Kingaku2 As Decimal, ByVal Koseihi2 As Decimal, ByVal Susei2 As Decimal, ByVal Kingaku3 As Decimal, ByVal Koseihi3 As Decimal, ByVal Susei3 As Decimal, ByVal Kingaku4 As Decimal, ByVal Koseihi4 As Decimal, ByVal Susei4 As Decimal, ByVal Kingaku5 As Decimal, ByVal Koseihi5 As Decimal, ByVal Susei5 As Decimal, ByVal Kingaku6 As Decimal, ByVal Hiritsu As Decimal, ByVal KasenKbn As String) As C_ZaiYoyakuGokiBSPLMeisaiRow
             Dim rowC_ZaiYoyakuGokiBSPLMeisaiRow As C_ZaiYoyakuGokiBSPLMeisaiRow = CType(Me.NewRow,C_ZaiYoyakuGokiBSPLMeisaiRow)
             Dim columnValuesArray() As Object = New Object() {HyoKbn, GyoRenban, GyoKbn, KamokuName, Kakko1, Kakko2, Kingaku1, Koseihi1, Susei1, Kingaku2, Koseihi2, Susei2, Kingaku3, Koseihi3, Susei3, Kingaku4, Koseihi4, Susei4, Kingaku5, Koseihi5, Susei5, Kingaku6, Hiritsu, KasenKbn}
             rowC_ZaiYoyakuGokiBSPLMeisaiRow.ItemArray = columnValuesArray
@@ -653,33 +653,33 @@ Partial Public Class CZaiYoyakuGokiBSPLMeisaiData
             MyBase.Columns.Add(Me.columnKakko2)
             Me.columnKingaku1 = New Global.System.Data.DataColumn("Kingaku1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKingaku1)
-            Me.columnKoseihi1 = New Global.System.Data.DataColumn("Koseihi1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKoseihi1 = New Global.System.Data.DataColumn("Koseihi1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKoseihi1)
-            Me.columnSusei1 = New Global.System.Data.DataColumn("Susei1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSusei1 = New Global.System.Data.DataColumn("Susei1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSusei1)
             Me.columnKingaku2 = New Global.System.Data.DataColumn("Kingaku2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKingaku2)
-            Me.columnKoseihi2 = New Global.System.Data.DataColumn("Koseihi2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKoseihi2 = New Global.System.Data.DataColumn("Koseihi2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKoseihi2)
-            Me.columnSusei2 = New Global.System.Data.DataColumn("Susei2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSusei2 = New Global.System.Data.DataColumn("Susei2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSusei2)
             Me.columnKingaku3 = New Global.System.Data.DataColumn("Kingaku3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKingaku3)
-            Me.columnKoseihi3 = New Global.System.Data.DataColumn("Koseihi3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKoseihi3 = New Global.System.Data.DataColumn("Koseihi3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKoseihi3)
-            Me.columnSusei3 = New Global.System.Data.DataColumn("Susei3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSusei3 = New Global.System.Data.DataColumn("Susei3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSusei3)
             Me.columnKingaku4 = New Global.System.Data.DataColumn("Kingaku4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKingaku4)
-            Me.columnKoseihi4 = New Global.System.Data.DataColumn("Koseihi4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKoseihi4 = New Global.System.Data.DataColumn("Koseihi4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKoseihi4)
-            Me.columnSusei4 = New Global.System.Data.DataColumn("Susei4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSusei4 = New Global.System.Data.DataColumn("Susei4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSusei4)
             Me.columnKingaku5 = New Global.System.Data.DataColumn("Kingaku5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKingaku5)
-            Me.columnKoseihi5 = New Global.System.Data.DataColumn("Koseihi5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKoseihi5 = New Global.System.Data.DataColumn("Koseihi5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKoseihi5)
-            Me.columnSusei5 = New Global.System.Data.DataColumn("Susei5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSusei5 = New Global.System.Data.DataColumn("Susei5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSusei5)
             Me.columnKingaku6 = New Global.System.Data.DataColumn("Kingaku6", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKingaku6)
@@ -1006,10 +1006,10 @@ Partial Public Class CZaiYoyakuGokiBSPLMeisaiData
             End Set
         End Property
         
-        Public Property Koseihi1() As String
+        Public Property Koseihi1() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiYoyakuGokiBSPLMeisai.Koseihi1Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiYoyakuGokiBSPLMeisai.Koseihi1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiYoyakuGokiBSPLMeisai' にある列 'Koseihi1' の値は DBNull です。", e)
                 End Try
@@ -1030,10 +1030,10 @@ Partial Public Class CZaiYoyakuGokiBSPLMeisaiData
             End Set
         End Property
         
-        Public Property Susei1() As String
+        Public Property Susei1() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiYoyakuGokiBSPLMeisai.Susei1Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiYoyakuGokiBSPLMeisai.Susei1Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiYoyakuGokiBSPLMeisai' にある列 'Susei1' の値は DBNull です。", e)
                 End Try
@@ -1078,10 +1078,10 @@ Partial Public Class CZaiYoyakuGokiBSPLMeisaiData
             End Set
         End Property
         
-        Public Property Koseihi2() As String
+        Public Property Koseihi2() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiYoyakuGokiBSPLMeisai.Koseihi2Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiYoyakuGokiBSPLMeisai.Koseihi2Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiYoyakuGokiBSPLMeisai' にある列 'Koseihi2' の値は DBNull です。", e)
                 End Try
@@ -1102,10 +1102,10 @@ Partial Public Class CZaiYoyakuGokiBSPLMeisaiData
             End Set
         End Property
         
-        Public Property Susei2() As String
+        Public Property Susei2() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiYoyakuGokiBSPLMeisai.Susei2Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiYoyakuGokiBSPLMeisai.Susei2Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiYoyakuGokiBSPLMeisai' にある列 'Susei2' の値は DBNull です。", e)
                 End Try
@@ -1150,10 +1150,10 @@ Partial Public Class CZaiYoyakuGokiBSPLMeisaiData
             End Set
         End Property
         
-        Public Property Koseihi3() As String
+        Public Property Koseihi3() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiYoyakuGokiBSPLMeisai.Koseihi3Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiYoyakuGokiBSPLMeisai.Koseihi3Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiYoyakuGokiBSPLMeisai' にある列 'Koseihi3' の値は DBNull です。", e)
                 End Try
@@ -1174,10 +1174,10 @@ Partial Public Class CZaiYoyakuGokiBSPLMeisaiData
             End Set
         End Property
         
-        Public Property Susei3() As String
+        Public Property Susei3() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiYoyakuGokiBSPLMeisai.Susei3Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiYoyakuGokiBSPLMeisai.Susei3Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiYoyakuGokiBSPLMeisai' にある列 'Susei3' の値は DBNull です。", e)
                 End Try
@@ -1222,10 +1222,10 @@ Partial Public Class CZaiYoyakuGokiBSPLMeisaiData
             End Set
         End Property
         
-        Public Property Koseihi4() As String
+        Public Property Koseihi4() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiYoyakuGokiBSPLMeisai.Koseihi4Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiYoyakuGokiBSPLMeisai.Koseihi4Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiYoyakuGokiBSPLMeisai' にある列 'Koseihi4' の値は DBNull です。", e)
                 End Try
@@ -1246,10 +1246,10 @@ Partial Public Class CZaiYoyakuGokiBSPLMeisaiData
             End Set
         End Property
         
-        Public Property Susei4() As String
+        Public Property Susei4() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiYoyakuGokiBSPLMeisai.Susei4Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiYoyakuGokiBSPLMeisai.Susei4Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiYoyakuGokiBSPLMeisai' にある列 'Susei4' の値は DBNull です。", e)
                 End Try
@@ -1294,10 +1294,10 @@ Partial Public Class CZaiYoyakuGokiBSPLMeisaiData
             End Set
         End Property
         
-        Public Property Koseihi5() As String
+        Public Property Koseihi5() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiYoyakuGokiBSPLMeisai.Koseihi5Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiYoyakuGokiBSPLMeisai.Koseihi5Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiYoyakuGokiBSPLMeisai' にある列 'Koseihi5' の値は DBNull です。", e)
                 End Try
@@ -1318,10 +1318,10 @@ Partial Public Class CZaiYoyakuGokiBSPLMeisaiData
             End Set
         End Property
         
-        Public Property Susei5() As String
+        Public Property Susei5() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiYoyakuGokiBSPLMeisai.Susei5Column.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiYoyakuGokiBSPLMeisai.Susei5Column.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiYoyakuGokiBSPLMeisai' にある列 'Susei5' の値は DBNull です。", e)
                 End Try

@@ -281,6 +281,33 @@ Public Class J06KbJobTests
     End Sub
 
     ''' <summary>
+    ''' 06-41 with 要約5期B/S及びP/L ticked on 出力様式 (F6, the list's eighth check box, 閉じる): April typed, PDF chosen, F9
+    ''' prints it after the cover with the typed sale (110 thousand yen) on its 売上高 line in the current period's column (its
+    ''' lines are report 11's). The output style is put back after.
+    ''' </summary>
+    <Fact>
+    Public Sub FivePeriodSummaryTickedOnTheStyleIsPrinted()
+        Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
+        Try
+            result = J02GtOutputJobTests.Print("mnuKbKeieiBunsekiOutput", "ZaiKbKeieiBunsekiOutputEdit", "uclFromOutputMonth uclToOutputMonth",
+                                               Sub(screen) BMenuJob.Press(screen, 6),
+                                               Function(f)
+                                                   If f.Name <> "frmZaiFw2PrintStyleInput" Then Return False
+                                                   BMenuJob.Click(f.Controls.Find("shtKeieiBunsekiOutputList", True).Single(), 1, 7)
+                                                   BMenuJob.Press(f, 12)
+                                                   Return True
+                                               End Function)
+        Finally
+            PMsPage01JobTests.Exec("UPDATE M_ZaiOutputStyle SET KbYoyaku5kiOutputKbn = NULL WHERE JimushoID = '0001' AND NaibuID = 1")
+        End Try
+        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
+        Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
+        Assert.Contains("Form ZaiKbYoyakuGokiBSPL", result.Text)
+        Assert.Matches("KamokuName\(2\):\s+売上高", result.Text)
+        Assert.Matches("Kingaku5\(2\):\s+110", result.Text)
+    End Sub
+
+    ''' <summary>
     ''' 06-45 ローカルベンチマーク: the list offers its report, so F9 asks no report of the user but where to save the book
     ''' (a path typed into the save dialog), and writes the book there from its workbook template (the plain one shipped in
     ''' Crf/Zai/0, README): the client's name beside its caption on the input sheet, the periods' figures under theirs.
