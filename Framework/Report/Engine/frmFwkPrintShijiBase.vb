@@ -344,20 +344,15 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
         ''' 印刷指示データの帳票を、選ばれた出力種類で出力する
         ''' </summary>
         Public Sub ReportStartCallingAuto(ByVal info As PrintShijiDataInfo)
-            ReportOutput.Execute(Me.UserContext, OrderedInfos(info.OutputInfos), SelectedOutputSyurui, IsShowMaxPage, isManualProgressPageUp, PrintButtonVisible, TreeViewVisible)
+            ReportOutput.Execute(Me.UserContext, info.OutputInfos, SelectedOutputSyurui, IsShowMaxPage, isManualProgressPageUp, PrintButtonVisible, TreeViewVisible)
         End Sub
 
         ''' <summary>
         ''' 出力情報の帳票を、選ばれた出力種類で出力する
         ''' </summary>
         Public Sub ReportStartCalling(ByVal infos As OutputInfoCollection)
-            ReportOutput.Execute(Me.UserContext, OrderedInfos(infos), SelectedOutputSyurui, IsShowMaxPage, isManualProgressPageUp, PrintButtonVisible, TreeViewVisible)
+            ReportOutput.Execute(Me.UserContext, infos, SelectedOutputSyurui, IsShowMaxPage, isManualProgressPageUp, PrintButtonVisible, TreeViewVisible)
         End Sub
-
-        ''' <summary>出力順（画面が加えた順）</summary>
-        Private Function OrderedInfos(ByVal infos As IEnumerable(Of OutputInfoItem)) As List(Of OutputInfoItem)
-            Return New List(Of OutputInfoItem)(infos)
-        End Function
 
 #Region "帳票一覧"
 
