@@ -9,14 +9,14 @@ Public MustInherit Class ZaiBmPlainOutputEdit
 
     Protected Sub New(ByVal title As String, ByVal amounts As PlainColumn())
         MyBase.New(title, New PlainColumn() {
-            New PlainColumn("部門", "BumonCode", 0.5!), New PlainColumn("", "BumonName", 1.2!),
-            New PlainColumn("科目", "KamokuCode", 0.5!), New PlainColumn("", "KamokuName", 1.4!)}.Concat(amounts).ToArray(),
+            New PlainColumn("部門", "BumonCode", 0.4!), New PlainColumn("", "BumonName", 1.0!),
+            New PlainColumn("科目", "KamokuCode", 0.4!), New PlainColumn("", "KamokuName", 1.0!)}.Concat(amounts).ToArray(),
             Fw.Data.ZaiFwConst.Category.Bukyokubetsu, 7.0!)
     End Sub
 
     ''' <summary>The twelve month columns of the detail table's prefix (YosanGaku1..12, Zandaka1..12)</summary>
     Protected Shared Function MonthColumns(ByVal prefix As String) As PlainColumn()
-        Return Enumerable.Range(1, 12).Select(Function(m) New PlainColumn(String.Empty, prefix & m.ToString(), 0.85!, "#,##0")).ToArray()
+        Return Enumerable.Range(1, 12).Select(Function(m) New PlainColumn(String.Empty, prefix & m.ToString(), 0.6!, "#,##0")).ToArray()
     End Function
 
     ''' <summary>The caption of the amount column at index (after the four lead columns): "4月" from the header's Tsuki of that month</summary>

@@ -8,7 +8,7 @@ Public Class ZaiBmYosanOutputEdit
     Inherits ZaiBmPlainOutputEdit
 
     Public Sub New()
-        MyBase.New("部門別予算一覧表", MonthColumns("YosanGaku").Concat({New PlainColumn("年間予算", "NenYosanGaku", 1.0!, "#,##0")}).ToArray())
+        MyBase.New("部門別予算一覧表", MonthColumns("YosanGaku").Concat({New PlainColumn("年間予算", "NenYosanGaku", 0.8!, "#,##0")}).ToArray())
     End Sub
 
     Protected Overrides Function DetailTable(ByVal customize As Object) As DataTable

@@ -8,7 +8,7 @@ Public Class ZaiBmZandakaRengetsuOutputEdit
     Inherits ZaiBmPlainOutputEdit
 
     Public Sub New()
-        MyBase.New("部門別残高連月表", MonthColumns("Zandaka").Concat({New PlainColumn("決算", "KessanZandaka", 0.9!, "#,##0")}).ToArray())
+        MyBase.New("部門別残高連月表", MonthColumns("Zandaka").Concat({New PlainColumn("決算", "KessanZandaka", 0.8!, "#,##0")}).ToArray())
     End Sub
 
     Protected Overrides Function DetailTable(ByVal customize As Object) As DataTable

@@ -9,13 +9,13 @@ Public Class ZaiCfChoseiKamokuOutputEdit
 
     Public Sub New()
         MyBase.New("調整科目一覧表", New PlainColumn() {
-            New PlainColumn("入力区分", "ChoseiInputKbnName", 1.0!), New PlainColumn("コード", "ChoseiKamokuCode", 0.5!),
-            New PlainColumn("調整科目", "ChoseiKamokuName", 1.6!), New PlainColumn("科目区分", "ChoseiKamokuKbn", 1.0!),
-            New PlainColumn("備考", "Biko1", 1.2!), New PlainColumn("集計先", "CfKamokuShukeiSaki1", 1.2!),
+            New PlainColumn("入力区分", "ChoseiInputKbnName", 0.9!), New PlainColumn("コード", "ChoseiKamokuCode", 0.5!),
+            New PlainColumn("調整科目", "ChoseiKamokuName", 1.3!), New PlainColumn("科目区分", "ChoseiKamokuKbn", 0.7!),
+            New PlainColumn("備考", "Biko1", 0.9!), New PlainColumn("集計先", "CfKamokuShukeiSaki1", 1.0!),
             New PlainColumn("加減", "KagenKbn", 0.4!), New PlainColumn("識別", "ShikibetsuKamokuKbn", 0.6!),
-            New PlainColumn("コード", "ZaimuChoseiKamokuCode", 0.5!), New PlainColumn("財務科目・調整科目", "ZaimuKamokuName", 1.4!),
-            New PlainColumn("", "ShikibetsuChoseiKamokuName", 1.2!), New PlainColumn("補助", "HojoCode", 0.4!),
-            New PlainColumn("", "HojoName", 1.0!), New PlainColumn("引用", "InyoKbn", 0.6!)})
+            New PlainColumn("コード", "ZaimuChoseiKamokuCode", 0.5!), New PlainColumn("財務科目・調整科目", "ZaimuKamokuName", 1.1!),
+            New PlainColumn("", "ShikibetsuChoseiKamokuName", 1.0!), New PlainColumn("補助", "HojoCode", 0.4!),
+            New PlainColumn("", "HojoName", 0.9!), New PlainColumn("引用", "InyoKbn", 0.6!)})
     End Sub
 
     Protected Overrides Function DetailTable(ByVal customize As Object) As DataTable

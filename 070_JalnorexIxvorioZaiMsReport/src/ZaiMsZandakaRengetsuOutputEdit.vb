@@ -13,8 +13,8 @@ Public Class ZaiMsZandakaRengetsuOutputEdit
     Public Sub New()
         MyBase.New("残高一覧表", New PlainColumn() {
             New PlainColumn("ｺｰﾄﾞ", "KamokuCode", 0.45!), New PlainColumn("", "MeishoKakkoHidari", 0.12!),
-            New PlainColumn("勘定科目", "KamokuName", 1.1!), New PlainColumn("", "MeishoKakkoMigi", 0.12!),
-            New PlainColumn("補助科目", "HojoName", 0.9!), New PlainColumn("期首残高", "KishuZandaka", 0.7!, "#,##0")}.Concat(
+            New PlainColumn("勘定科目", "KamokuName", 1.0!), New PlainColumn("", "MeishoKakkoMigi", 0.12!),
+            New PlainColumn("補助科目", "HojoName", 0.7!), New PlainColumn("期首残高", "KishuZandaka", 0.6!, "#,##0")}.Concat(
             Enumerable.Range(1, 12).Select(Function(m) New PlainColumn("", "Zandaka" & m, 0.6!, "#,##0"))).Concat(
             {New PlainColumn("決算", "KessanZandaka", 0.6!, "#,##0")}).ToArray(),
             Fw.Data.ZaiFwConst.Category.mst, 7.0!)

@@ -13,7 +13,7 @@ Public Class ZaiHjRengetsuHasseiZanOutputEdit
     Public Sub New()
         MyBase.New("補助連月表", New PlainColumn() {New PlainColumn("補助", "HojoCode", 0.5!), New PlainColumn("補助科目", "HojoHyojiName", 1.2!),
                                New PlainColumn("期首残高", "KishuZandaka", 0.9!, "#,##0")}.Concat(
-                               Months.Select(Function(m) New PlainColumn(m, m, 0.85!, "#,##0"))).Concat(
+                               Months.Select(Function(m) New PlainColumn(m, m, 0.6!, "#,##0"))).Concat(
                                New PlainColumn() {New PlainColumn("累計", "Ruikei", 0.9!, "#,##0")}).ToArray())
     End Sub
 

@@ -13,13 +13,13 @@ Public Class ZaiHjShukeiOutputEdit
 
     Public Sub New()
         MyBase.New("補助集計表", New PlainColumn() {
-            New PlainColumn("科目", "KamokuCode", 0.5!), New PlainColumn("勘定科目", "KamokuHyojiName", 1.2!),
-            New PlainColumn("補助", "HojoCode", 0.5!), New PlainColumn("補助科目", "HojoHyojiName", 1.2!),
-            New PlainColumn("前月残高", "ZengetsuZandaka", 1.0!, "#,##0"), New PlainColumn("借方発生額", "KarikataHasseiGaku", 1.0!, "#,##0"),
-            New PlainColumn("貸方発生額", "KashikataHasseiGaku", 1.0!, "#,##0"), New PlainColumn("当月残高", "TogetsuZandaka", 1.0!, "#,##0"),
-            New PlainColumn("構成比", "TogetsuKoseihi", 0.5!, "0.00"), New PlainColumn("期首残高", "KishuZandaka", 1.0!, "#,##0"),
-            New PlainColumn("構成比", "KishuKoseihi", 0.5!, "0.00"), New PlainColumn("借方累計", "KarikataRuikei", 1.0!, "#,##0"),
-            New PlainColumn("貸方累計", "KashikataRuikei", 1.0!, "#,##0"), New PlainColumn("増減金額", "Zogen", 1.0!, "#,##0")})
+            New PlainColumn("科目", "KamokuCode", 0.4!), New PlainColumn("勘定科目", "KamokuHyojiName", 1.0!),
+            New PlainColumn("補助", "HojoCode", 0.4!), New PlainColumn("補助科目", "HojoHyojiName", 1.0!),
+            New PlainColumn("前月残高", "ZengetsuZandaka", 0.85!, "#,##0"), New PlainColumn("借方発生額", "KarikataHasseiGaku", 0.85!, "#,##0"),
+            New PlainColumn("貸方発生額", "KashikataHasseiGaku", 0.85!, "#,##0"), New PlainColumn("当月残高", "TogetsuZandaka", 0.85!, "#,##0"),
+            New PlainColumn("構成比", "TogetsuKoseihi", 0.5!, "0.00"), New PlainColumn("期首残高", "KishuZandaka", 0.85!, "#,##0"),
+            New PlainColumn("構成比", "KishuKoseihi", 0.5!, "0.00"), New PlainColumn("借方累計", "KarikataRuikei", 0.85!, "#,##0"),
+            New PlainColumn("貸方累計", "KashikataRuikei", 0.85!, "#,##0"), New PlainColumn("増減金額", "Zogen", 0.85!, "#,##0")})
     End Sub
 
     Protected Overrides Function DetailTable(ByVal customize As Object) As DataTable

@@ -117,6 +117,7 @@ Public Class CHjSubAccountTests
                                                                 End Sub)
                                   Assert.Contains("補助得意先", text)
                                   Assert.Contains("54,321", text)
+                                  Assert.Empty(Printed.PastTheEdge(text))
                               End Sub)
     End Sub
 
@@ -131,6 +132,7 @@ Public Class CHjSubAccountTests
                                                                 Sub(frm) DirectCast(frm.Controls.Find("uclOutputMonth", True).Single(), Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor).Value = 3)
                                   Assert.Contains("補助得意先", text)
                                   Assert.Contains("54,321", text)
+                                  Assert.Empty(Printed.PastTheEdge(text))
                               End Sub)
     End Sub
 

@@ -145,6 +145,7 @@ Public Class BBmZandakaInputJobTests
         Assert.Contains("BumonName: B37部門", text)
         Assert.Contains("KamokuName: 支払手数料", text)
         Assert.Contains(amount, text)
+        Assert.Empty(Printed.PastTheEdge(text))
     End Sub
 
     ''' <summary>The control the keyboard's keys go to.</summary>

@@ -59,6 +59,8 @@ Public Class CCfKamokuInputTests
         Assert.Contains("キャッシュ・フロー科目情報一覧表", report)
         Assert.Contains("CFKamokuCode: 0020", report)
         Assert.Contains("CFKamokuName: 営業収入", report)
+        ' Its columns, 引用 the last, stand within the landscape page.
+        Assert.Empty(Printed.PastTheEdge(report))
     End Sub
 
 End Class

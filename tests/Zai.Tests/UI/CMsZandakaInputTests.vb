@@ -115,6 +115,7 @@ Public Class CMsZandakaInputTests
         text = Assert.Single(rengetsu)
         Assert.Contains("TextBox KamokuName: 現金", text)
         Assert.Contains("TextBox Zandaka1: 50,000", text)
+        Assert.Empty(Printed.PastTheEdge(text))
     End Sub
 
     ''' <summary>Types 50,000 as the opening balance of 現金 (111) and of 買掛金 (311) on the month sheet.</summary>

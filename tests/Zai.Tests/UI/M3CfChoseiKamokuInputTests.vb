@@ -107,6 +107,8 @@ Public Class M3CfChoseiKamokuInputTests
         Assert.Contains("調整科目一覧表", report)
         Assert.Contains("ChoseiInputKbnName: 現金及び現金同等物の調整", report)
         Assert.Contains("ChoseiKamokuName: M3印刷科目", report)
+        ' Its columns, 補助 and 引用 the last, stand within the landscape page.
+        Assert.Empty(Printed.PastTheEdge(report))
     End Sub
 
 End Class

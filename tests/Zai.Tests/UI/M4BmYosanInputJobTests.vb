@@ -121,6 +121,8 @@ Public Class M4BmYosanInputJobTests
         Assert.Contains("KamokuName: 売上高", text)
         Assert.Contains("YosanGaku1: 10,000", text)
         Assert.Contains("NenYosanGaku: 120,000", text)
+        ' Its fourteen amount columns stand within the landscape page.
+        Assert.Empty(Printed.PastTheEdge(text))
     End Sub
 
     Private Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)

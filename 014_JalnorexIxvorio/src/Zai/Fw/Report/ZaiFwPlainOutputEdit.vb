@@ -52,8 +52,11 @@ Namespace Zai.Fw.Report
                 left += c.Width
             Next
             Me.PrintWidth = Math.Max(7.0!, left)
-            ' A list wider than an A4 page stands across it.
+            ' A list wider than an A4 page stands across it, within the margins of its sibling ZaiFwListOutputEditBase
+            ' (0.4 in): its columns add up to 10.8 in at most.
             If left > 7.0! Then Me.PageSettings.Orientation = GrapeCity.ActiveReports.Document.Section.PageOrientation.Landscape
+            Me.PageSettings.Margins.Left = 0.4!
+            Me.PageSettings.Margins.Right = 0.4!
             Me.Sections.Add(PageHeader)
             Me.Sections.Add(Detail)
         End Sub
