@@ -26,12 +26,21 @@ Public Class ZaiGtHokokushikiShisanhyoOutputEditSub
     End Sub
 
     ''' <summary>
+    ''' 出力様式の科目コード・構成比が出力しない（False）なら、その列を出さない（兄弟の勘定式・A4 の帳票と同じ）。
     ''' 精算表（ヘッダの帳票区分 1）: ロジック(046)は期間の残高を前月残高の項目に入れ、借方・貸方・当月残高を 0 にする。
     ''' その残高を「残高」の見出しの下に出し、0 のままの列は出さない。
     ''' </summary>
     Private Sub ZaiGtHokokushikiShisanhyoOutputEditSub_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim edit As ZaiGtHokokushikiShisanhyoOutputEdit = TryCast(If(Me.ParentReport Is Nothing, Nothing, Me.ParentReport.ParentReport), ZaiGtHokokushikiShisanhyoOutputEdit)
-        If edit Is Nothing OrElse edit.shisanhyoHakushiHeaderRow.ChohyoKbn <> 1 Then Return
+        If edit Is Nothing Then Return
+        Dim style As ZaiOutputStyleData.M_ZaiOutputStyleRow = edit.customInfo.OutputStyleDs.M_ZaiOutputStyle(0)
+        For Each section As GrapeCity.ActiveReports.SectionReportModel.Section In Me.Sections
+            For Each ctrl As GrapeCity.ActiveReports.SectionReportModel.ARControl In section.Controls
+                Dim column As String = ctrl.Name.Replace("lbl", "")
+                If (column = "KamokuCode" AndAlso Not style.KamokuCodeOutputKbn) OrElse (column = "Koseihi" AndAlso Not style.KoseihiOutputKbn) Then ctrl.Visible = False
+            Next
+        Next
+        If edit.shisanhyoHakushiHeaderRow.ChohyoKbn <> 1 Then Return
         For Each section As GrapeCity.ActiveReports.SectionReportModel.Section In Me.Sections
             For Each ctrl As GrapeCity.ActiveReports.SectionReportModel.ARControl In section.Controls
                 If ctrl.Name = "lblZengetsuZandaka" Then

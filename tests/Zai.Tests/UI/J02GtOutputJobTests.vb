@@ -79,7 +79,6 @@ Public Class J02GtOutputJobTests
         Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: 資産\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 121,000"), result.Text)
         ' The voucher's tax on 仮受消費税's credit side.
         Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: 仮受消費税\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox KashikataHasseiGaku: 11,000"), result.Text)
-        Assert.Contains("Koseihi: 100.0", result.Text)
         ' Its total lines: the assets total's debit side, the net assets and 負債純資産 (the sheet balances), the profit.
         For Each total As String In {"資産\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox KarikataHasseiGaku: 121,000", "純資産\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 110,000",
                                      "負債純資産\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 121,000", "当期純損益\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 110,000"}
@@ -96,7 +95,7 @@ Public Class J02GtOutputJobTests
         Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
         Assert.Contains("110,000", result.Text)
         ' Each table's column headings, under its title and above its first account.
-        Assert.Matches(New Regex("\] TextBox txtTitleName: 損 益 計 算 書\r?\n(?:.*\r?\n)*?.* x=\s*([\d.]+) [^\]]*\] Label lblKamokuCode: コード\r?\n(?:.*\r?\n)*?.* x=\s*\1 [^\]]*\] TextBox KamokuCode: 511\r?\n"), result.Text)
+        Assert.Matches(New Regex("\] TextBox txtTitleName: 損 益 計 算 書\r?\n(?:.*\r?\n)*?.* x=\s*([\d.]+) [^\]]*\] Label lblKamokuName: 科目\r?\n(?:.*\r?\n)*?.* x=\s*\1 [^\]]*\] TextBox KamokuName: 売上高\r?\n"), result.Text)
         ' The worksheet's one amount, each account's balance (046 fills it alone), under its own heading; no columns of zeros.
         Assert.Contains("Label lblZengetsuZandaka: 残高", result.Text)
         Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: 売上高\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox ZengetsuZandaka: 110,000"), result.Text)
@@ -301,6 +300,50 @@ Public Class J02GtOutputJobTests
         Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
         Assert.Contains(line, result.Text)
         Assert.Contains(amount, result.Text)
+    End Sub
+
+    ''' <summary>
+    ''' 02-54 with 科目コード and 構成比 chosen on its 出力様式 (F6, 出力しない or 出力する, the paper it has): the trial balance
+    ''' prints the code and ratio columns (普通預金 131, its share of the assets 100.0) only when 出力する is chosen. The
+    ''' style is put back at the end.
+    ''' </summary>
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub TrialBalancePrintsTheCodeAndRatioAsTheStyleSays(output As Boolean)
+        Dim chose As Boolean
+        Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
+        Try
+            result = Print("mnuGtShisanhyoOutput", "ZaiGtHokokushikiShisanhyoOutputEditControl", "uclFromOutputMonthID uclToOutputMonthID",
+                           Sub(screen)
+                               BMenuJob.Press(screen, 6)
+                               For Each month As String In {"uclFromOutputMonthID", "uclToOutputMonthID"}
+                                   DirectCast(screen.Controls.Find(month, True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                               Next
+                           End Sub,
+                           Function(f)
+                               Dim code = f.Controls.Find("optHakushiKamokuCodeOutputKbn" & If(output, "1", "0"), True)
+                               If code.Length = 0 Then Return False
+                               DirectCast(code(0), RadioButton).Checked = True
+                               DirectCast(f.Controls.Find("optHakushiKoseihiOutputKbn" & If(output, "1", "0"), True).Single(), RadioButton).Checked = True
+                               chose = True
+                               BMenuJob.Press(f, 12)
+                               Return True
+                           End Function)
+        Finally
+            Using con As SqlConnection = Connection.Create("Pap05DB")
+                con.Open()
+                Exec(con, "UPDATE M_ZaiOutputStyle SET KamokuCodeOutputKbn = NULL, KoseihiOutputKbn = NULL WHERE JimushoID = '0001' AND NaibuID = 1")
+            End Using
+        End Try
+        Assert.True(chose, "出力様式 showed no choice for 科目コード")
+        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
+        Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
+        Assert.Contains("TextBox KamokuName: 普通預金", result.Text)
+        Assert.Equal(output, result.Text.Contains("TextBox KamokuCode: 131"))
+        Assert.Equal(output, result.Text.Contains("Label lblKamokuCode: コード"))
+        Assert.Equal(output, result.Text.Contains("Label lblKoseihi: 構成比(%)"))
+        Assert.Equal(output, result.Text.Contains("TextBox Koseihi: 100.0"))
     End Sub
 
     ''' <summary>On a style dialog: chooses the paper of that name in its 用紙の種類 list (False if the dialog has no such list or choice).</summary>
