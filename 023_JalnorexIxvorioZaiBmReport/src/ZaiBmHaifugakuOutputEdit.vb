@@ -39,7 +39,7 @@ Public Class ZaiBmHaifugakuOutputEdit
         Dim customInfo As Jalnorex.Ixvorio.Zai.Bm.Data.ZaiBmHaifugakuOutputResultData = CType(Me.OutputInfo.Customize, Jalnorex.Ixvorio.Zai.Bm.Data.ZaiBmHaifugakuOutputResultData)
         Dim header As DataRow = customInfo.HaifugakuOutputHeaderDs(customInfo.HairetsuNumber).Tables(0).Rows(0)
         AddHeaderText("txtShoTitle", Convert.ToString(header("ShoTitle")))
-        AddHeaderText("txtKikan", WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD")) & "　（単位：" & Convert.ToString(header("Tanni")) & "）")
+        AddHeaderText("txtKikan", WarekiText(header("TeishutsuGengo"), header("TeishutsuNen"), header("TeishutsuTsuki")) & "分　（" & WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD")) & "）　（単位：" & Convert.ToString(header("Tanni")) & "）")
         ' 部門の列の見出しはヘッダの各部門の名前
         For i As Integer = 1 To 6
             SetColumnCaption("Kingaku" & i, Convert.ToString(header("BumonName" & i)))

@@ -30,7 +30,7 @@ Public Class ZaiGtNikiHikakuSonnekiOutputEdit
         Dim customInfo As ZaiGtNikiHikakuSonnekiOutputResultData = CType(Me.OutputInfo.Customize, ZaiGtNikiHikakuSonnekiOutputResultData)
         Dim header As DataRow = customInfo.NikiHikakuSonnekiHeaderDs(customInfo.HairetsuNumber).Tables(0).Rows(0)
         AddHeaderText("txtKomonsakiName", Convert.ToString(header("KomonsakiName")))
-        AddHeaderText("txtKikan", WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD")) & "　（単位：" & Convert.ToString(header("Tanni")) & "）")
+        AddHeaderText("txtKikan", WarekiText(header("TeishutsuGengo"), header("TeishutsuNen"), header("TeishutsuTsuki")) & "分　（" & WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD")) & "）　（単位：" & Convert.ToString(header("Tanni")) & "）")
         Me.DataSource = customInfo.NikiHikakuSonnekiMeisaiDs(customInfo.HairetsuNumber).Tables(0)
     End Sub
 

@@ -43,7 +43,7 @@ Public Class ZaiGtRengetsuSonneki2OutputEdit
         Dim customInfo As ZaiGtRengetsuSonnekiResultData = CType(Me.OutputInfo.Customize, ZaiGtRengetsuSonnekiResultData)
         Dim header As DataRow = customInfo.RengetsuSonnekiOutputHeaderDs(customInfo.HairetsuNumber).Tables(0).Rows(0)
         AddHeaderText("txtKomonsakiName", Convert.ToString(header("KomonsakiName")))
-        AddHeaderText("txtKikan", WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD")) & "　（単位：千円）")
+        AddHeaderText("txtKikan", WarekiText(header("TeishutsuGengo"), header("TeishutsuNen"), header("TeishutsuTsuki")) & "分　（" & WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD")) & "）　（単位：千円）")
         ' 月の列の見出しはヘッダの各月
         For i As Integer = 1 To 12
             SetColumnCaption("Kingaku" & i, Convert.ToString(header("Tsuki" & i)) & "月")

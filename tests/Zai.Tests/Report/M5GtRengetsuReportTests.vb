@@ -26,6 +26,10 @@ Public Class M5GtRengetsuReportTests
         h.ToJigyoNendoYY = 9
         h.ToJigyoNendoMM = 3
         h.ToJigyoNendoDD = 31
+        ' The month printed (046 fills it from the month's period end).
+        h.TeishutsuGengo = "令和"
+        h.TeishutsuNen = 8
+        h.TeishutsuTsuki = 4
         For i As Integer = 1 To 12
             h("Tsuki" & i) = (i + 2) Mod 12 + 1
         Next
@@ -47,7 +51,7 @@ Public Class M5GtRengetsuReportTests
 
         Dim text As String = ReportPdfText.Print(context, "ZaiGtRengetsuSonnekiOutputEditControl", data)
         Assert.Matches(New Regex("^=== Page 1 / 1 ", RegexOptions.Multiline), text)
-        Assert.Matches(New Regex(" txtKikan: 令和8年4月1日～令和9年3月31日　（単位：円）\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" txtKikan: 令和8年4月分　（令和8年4月1日～令和9年3月31日）　（単位：円）\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" lblKingaku1: 4月\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" lblKingaku12: 3月\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" KamokuName: 売上高\r?$", RegexOptions.Multiline), text)

@@ -100,7 +100,7 @@ Public Class BBmRengetsuYosanKanriJobTests
         Assert.Empty(job.Errors)
         Assert.True(reports.Length = 1, String.Join(" | ", job.Messages))
         Dim text As String = reports(0)
-        For Each shown As String In {"lblKingaku1: 共通部門", "lblKingaku2: 営業部門", "KamokuName: 支払手数料", "Kingaku1: 20,000", "Haifuritsu1: 100.00", "Kingaku2: 20,000", "Haifuritsu2: 100.00"}
+        For Each shown As String In {"txtKikan: 令和8年4月分　（令和8年4月1日～令和9年3月31日）", "lblKingaku1: 共通部門", "lblKingaku2: 営業部門", "KamokuName: 支払手数料", "Kingaku1: 20,000", "Haifuritsu1: 100.00", "Kingaku2: 20,000", "Haifuritsu2: 100.00"}
             Assert.Contains(shown, text)
         Next
     End Sub

@@ -153,14 +153,17 @@ Public Class J02GtOutputJobTests
 
     <Theory>
     <InlineData("mnuGtRengetsuTaishakuOutput", "ZaiGtRengetsuTaishakuOutputEditControl", "121,000", "KamokuName: 負債純資産\r?\n(?:.*\r?\n)*?.* Zandaka1: 121,000")>
-    <InlineData("mnuGtRengetsuSonnekiOutput", "ZaiGtRengetsuSonnekiOutputEditControl", "110,000", "GokeiName: 当期純損益\r?\n(?:.*\r?\n)*?.* Kingaku1: 110,000")>
-    Public Sub ComparisonAndMonthlyStatementsPrintAprilsAmounts(menuID As String, reportClass As String, amount As String, Optional total As String = Nothing)
+    <InlineData("mnuGtRengetsuSonnekiOutput", "ZaiGtRengetsuSonnekiOutputEditControl", "110,000", "GokeiName: 当期純損益\r?\n(?:.*\r?\n)*?.* Kingaku1: 110,000", "txtKikan: 令和8年4月分　（令和8年4月1日～令和9年3月31日）　（単位：円）")>
+    <InlineData("mnuGtNikiHikakuSonnekiOutput", "ZaiGtNikiHikakuSonnekiOutputEditControl", "110,000", Nothing, "txtKikan: 令和8年4月分　（令和8年4月1日～令和9年3月31日）　（単位：円）")>
+    Public Sub ComparisonAndMonthlyStatementsPrintAprilsAmounts(menuID As String, reportClass As String, amount As String, Optional total As String = Nothing, Optional period As String = Nothing)
         Dim result = Print(menuID, reportClass, "uclFromOutputMonth uclToOutputMonth")
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
         Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
         Assert.Contains(amount, result.Text)
         ' The statement's last total line (負債純資産, 当期純損益) with the voucher's amount.
         If total IsNot Nothing Then Assert.Matches(New Regex(total), result.Text)
+        ' The period: the month typed (April to April), in its fiscal year.
+        If period IsNot Nothing Then Assert.Contains(period, result.Text)
     End Sub
 
     ''' <summary>02-55, 02-60 and 02-62 with an April purchase besides the sale (仕入高 22,000 from 普通預金): the income
