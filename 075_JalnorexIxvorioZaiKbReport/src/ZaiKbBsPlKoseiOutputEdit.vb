@@ -57,7 +57,17 @@ Public Class ZaiKbBsPlKoseiOutputEdit
                 '見出し
                 If data.Header IsNot Nothing AndAlso data.Header.C_ZaiKb2BsPlKoseiHeader.Rows.Count <> 0 Then
                     For Each col As DataColumn In data.Header.C_ZaiKb2BsPlKoseiHeader.Columns
-                        report.Text(col.ColumnName, KomokuText(data.Header.C_ZaiKb2BsPlKoseiHeader.Rows(0)(col), minusReplacement))
+                        Dim value As Object = data.Header.C_ZaiKb2BsPlKoseiHeader.Rows(0)(col)
+                        If TypeOf value Is Date Then
+                            ' 事業年度（HyojiJigyoNendo）は兄弟のグラフ帳票（三期比較ＢＳ構成図）と同じく元号・年・月・日で
+                            Dim era As JapaneseEra = New DateUtil().ToJapaneseEra(CDate(value))
+                            report.Text("TeishutsuGengo", era.Era)
+                            report.Text("TeishutsuNen", New ZaiKbReportCommonUtil().ConvertGannen(era.Year))
+                            report.Text("TeishutsuTsuki", era.Month)
+                            report.Text("TeishutsuHi", era.Day)
+                        Else
+                            report.Text(col.ColumnName, KomokuText(value, minusReplacement))
+                        End If
                     Next
                 End If
 

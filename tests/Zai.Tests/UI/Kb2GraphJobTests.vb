@@ -13,13 +13,13 @@ Public Class Kb2GraphJobTests
     <Theory>
     <InlineData("mnuKb2HikakuSonnekiBunkiten", "ZaiKbHikakuSonnekiBunkitenOutputEdit")>
     <InlineData("mnuKb2GyosekiSuii", "ZaiKbGyosekiSuiiOutputEdit", True, "KamokuName#\d+: 当期純損益")>
-    <InlineData("mnuKb2BsPlKosei", "ZaiKbBsPlKoseiOutputEdit", False, "BsHyojiName#\d+: 純資産")>
-    <InlineData("mnuKb2SankiHikakuBsKosei", "ZaiKbSankiHikakuBsKoseiOutputEdit")>
+    <InlineData("mnuKb2BsPlKosei", "ZaiKbBsPlKoseiOutputEdit", False, "BsHyojiName#\d+: 純資産", True)>
+    <InlineData("mnuKb2SankiHikakuBsKosei", "ZaiKbSankiHikakuBsKoseiOutputEdit", False, Nothing, True)>
     <InlineData("mnuKb2SankiHikakuPlKosei", "ZaiKbSankiHikakuPlKoseiOutputEdit", True)>
     <InlineData("mnuKb2ZChart", "ZaiKbZChartOutputEdit", True)>
     <InlineData("mnuKb2SankiTsukibetsu", "ZaiKbSankiTsukibetsuOutputEdit")>
     <InlineData("mnuKb2GokiUriageRiekiKankei", "ZaiKbGokiUriageRiekiKankeiOutputEdit", True)>
-    Public Sub F9DrawsTheMonthsChartAndF10PrintsIt(menuID As String, editName As String, Optional period As Boolean = False, Optional line As String = Nothing)
+    Public Sub F9DrawsTheMonthsChartAndF10PrintsIt(menuID As String, editName As String, Optional period As Boolean = False, Optional line As String = Nothing, Optional dated As Boolean = False)
         Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
         Directory.CreateDirectory(dir)
         Dim before As String() = Directory.GetFiles(dir, editName & "-*")
@@ -53,6 +53,10 @@ Public Class Kb2GraphJobTests
         If line IsNot Nothing Then Assert.Matches(line, text)
         ' A report whose header gives the period: the fiscal year's first and last day (4/1 to 3/31).
         If period Then Assert.Matches("FromJigyoNendoMM: 4\r?\n(?:.*\r?\n)*?.*FromJigyoNendoDD: 1\r?\n(?:.*\r?\n)*?.*ToJigyoNendoMM: 3\r?\n(?:.*\r?\n)*?.*ToJigyoNendoDD: 31", text)
+        ' A report whose header gives the fiscal year's first day: its era, year, month and day (令和 8年 4月 1日); no report
+        ' prints a date as its date and time.
+        If dated Then Assert.Matches("TeishutsuGengo: 令和\r?\n.*TeishutsuNen: 8\r?\n.*TeishutsuTsuki: 4\r?\n.*TeishutsuHi: 1\r?\n", text)
+        Assert.DoesNotMatch(" \d+:\d\d:\d\d\r?\n", text)
     End Sub
 
     ''' <summary>The screen's charts</summary>
