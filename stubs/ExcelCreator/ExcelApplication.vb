@@ -140,9 +140,16 @@ Namespace Excel
                         Dim arr As Array = DirectCast(value, Array)
                         v = arr.GetValue(arr.GetLowerBound(0) + rc(0) - m_Range.Row1, arr.GetLowerBound(1) + rc(1) - m_Range.Col1)
                     End If
+                    Dim typedDate As Date
                     If TypeOf v Is String AndAlso DirectCast(v, String).StartsWith("=") Then
                         d.Formula = DirectCast(v, String).Substring(1)
                         d.Value = Nothing
+                    ElseIf TypeOf v Is String AndAlso Date.TryParse(DirectCast(v, String), typedDate) Then
+                        ' As Excel takes a text it is handed: one that reads as a date is that date, shown in the cell's
+                        ' number format (Excel's date and time where the cell has none).
+                        d.Formula = Nothing
+                        d.Value = typedDate
+                        If String.IsNullOrEmpty(d.Format) Then d.Format = "yyyy/m/d h:mm"
                     Else
                         d.Formula = Nothing
                         d.Value = v

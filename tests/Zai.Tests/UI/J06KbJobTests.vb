@@ -340,6 +340,10 @@ Public Class J06KbJobTests
                 Assert.Equal("商号|サンプル商事株式会社", xls.Cell("C5").Str & "|" & xls.Cell("D5").Str)
                 Assert.Equal("当期売上高", xls.Cell("C26").Str)
                 Assert.True(xls.Cell("D26").Value IsNot Nothing, "the current period's sales are not written")
+                ' 決算月: the current period's closing day, the text the edit hands Excel read as the date it is, shown in
+                ' the template's era format (as 06-42 prints its dates).
+                Assert.Equal(New Date(2027, 3, 31).ToOADate(), Convert.ToDouble(xls.Cell("D25").Value))
+                Assert.Equal("[$-411]ggge""年""m""月""d""日""", xls.Cell("D25").Attr.Format)
             End Using
         Finally
             IO.File.Delete(book)
