@@ -1574,7 +1574,10 @@ GO
 
 -- UF_ZaiShGetDenpyoUchiwakeBase: the consumption-tax totals of the vouchers dated @FromDate-@ToDate
 -- (UF_ZaiShGetShiwakeZeiMeisai; settlement vouchers when @IsKessan is '1'; the error vouchers left out) per tax category,
--- rate and account, and sub-account when @HojoMeisaiKbn is '1', in the columns of C_ZaiShohizeiUchiwakeShukeiInfo. Taxable
+-- rate and account (KamokuKbn '0', HojoNaibuID 0: all the account's lines, with or without a sub-account), and besides
+-- per sub-account (KamokuKbn '1', the lines on that sub-account) when @HojoMeisaiKbn is '1', or '2' and the account
+-- outputs its sub-accounts (HojoMeisaiOutputKbn, 01-33): 028 ZaiShShohizeiCalcLogic totals the '0' rows and shows the
+-- '1' rows under their account, in the columns of C_ZaiShohizeiUchiwakeShukeiInfo. Taxable
 -- lines: an amount whose tax is kept apart (InputKbn '1') goes to ZeinukiTorihikiKingaku with its tax in
 -- ZeinukiTorihikiShohizei, the others to ZeikomiTorihikiKingaku (...Kari/...Kashi by side) with their tax in
 -- ZeikomiTorihikiFurikaeShohizei. The other columns hold the amounts of their categories: Yushutsu 30-31 (exports),
@@ -1589,14 +1592,14 @@ AS
 RETURN (
     SELECT A.KazeiKbn, A.KamokuNaibuID, A.HojoNaibuID, A.ZeiritsuKbn, A.Zeiritsu, A.NationalTexRate, A.IsReducedTax,
            K.KamokuCode, K.KamokuCodeChar, K.HyojiName, ISNULL(H.HojoCode, '') AS HojoCode, ISNULL(H.HyojiName, '') AS HojoHyojiName,
-           K.KariKashiKbn, K.BSPLKbn, CASE WHEN A.HojoNaibuID = 0 THEN '0' ELSE '2' END AS KamokuKbn,
+           K.KariKashiKbn, K.BSPLKbn, A.KamokuKbn,
            CAST(ISNULL(NULLIF(LEFT(K.YosoKbn, 1), ''), '0') AS int) AS YosoShurui,
            A.ZeinukiTorihikiKingaku, A.ZeinukiTorihikiShohizei, A.ZeikomiTorihikiKingaku, A.ZeikomiTorihikiKingakuKari,
            A.ZeikomiTorihikiKingakuKashi, A.ZeikomiTorihikiFurikaeShohizei, A.ZeikomiTorihikiFurikaeShohizeiKari,
            A.ZeikomiTorihikiFurikaeShohizeiKashi, A.Yushutsu, A.HiKazeiYushutsu, A.HiKazeiUriage, A.HiKazeiShiire,
            A.YukashokenJyoto, A.ZeigaiTorihiki, A.TokuteiKazeiShiire
-      FROM (SELECT M.KazeiKbn, M.KamokuNaibuID,
-                   CASE WHEN @HojoMeisaiKbn = '1' THEN ISNULL(M.HojoNaibuID, 0) ELSE 0 END AS HojoNaibuID,
+      FROM (SELECT M.KazeiKbn, M.KamokuNaibuID, L.KamokuKbn,
+                   CASE WHEN L.KamokuKbn = '1' THEN M.HojoNaibuID ELSE 0 END AS HojoNaibuID,
                    ISNULL(M.ZeiritsuKbn, '') AS ZeiritsuKbn, M.Zeiritsu, M.NationalTexRate, M.IsReducedTax,
                    SUM(CASE WHEN M.Zeiritsu <> 0 AND M.InputKbn = '1' THEN M.Kingaku ELSE 0 END) AS ZeinukiTorihikiKingaku,
                    SUM(CASE WHEN M.Zeiritsu <> 0 AND M.InputKbn = '1' THEN M.Zeigaku ELSE 0 END) AS ZeinukiTorihikiShohizei,
@@ -1614,11 +1617,13 @@ RETURN (
                    SUM(CASE WHEN M.KazeiKbn = 0 THEN M.Kingaku ELSE 0 END) AS ZeigaiTorihiki,
                    SUM(CASE WHEN M.KazeiKbn IN (42, 43, 52, 53, 62, 63) THEN M.Kingaku ELSE 0 END) AS TokuteiKazeiShiire
               FROM UF_ZaiShGetShiwakeZeiMeisai(@JimushoID, @NaibuID, @FromDate, @ToDate, @IsKessan, @ErrorSerialNumber) AS M
-             GROUP BY M.KazeiKbn, M.KamokuNaibuID, CASE WHEN @HojoMeisaiKbn = '1' THEN ISNULL(M.HojoNaibuID, 0) ELSE 0 END,
+              JOIN (SELECT '0' AS KamokuKbn UNION ALL SELECT '1') AS L ON L.KamokuKbn = '0' OR ISNULL(M.HojoNaibuID, 0) <> 0
+             GROUP BY M.KazeiKbn, M.KamokuNaibuID, L.KamokuKbn, CASE WHEN L.KamokuKbn = '1' THEN M.HojoNaibuID ELSE 0 END,
                       M.ZeiritsuKbn, M.Zeiritsu, M.NationalTexRate, M.IsReducedTax) AS A
       JOIN M_ZaiKanjoKamoku AS K ON K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID AND K.KamokuNaibuID = A.KamokuNaibuID
       LEFT JOIN M_ZaiHojoKamoku AS H ON H.JimushoID = @JimushoID AND H.NaibuID = @NaibuID AND H.KamokuNaibuID = A.KamokuNaibuID
                                     AND H.HojoNaibuID = A.HojoNaibuID
+     WHERE A.KamokuKbn = '0' OR @HojoMeisaiKbn = '1' OR (@HojoMeisaiKbn = '2' AND K.HojoMeisaiOutputKbn = 1)
 )
 GO
 

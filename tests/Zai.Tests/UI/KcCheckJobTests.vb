@@ -44,6 +44,46 @@ Public Class KcCheckJobTests
     End Sub
 
     ''' <summary>
+    ''' 10-32 after a sale on 511's sub-account 001 (110,000, set up as 01-33 stores it) and one on 511 itself (50,000):
+    ''' 売上高's line holds both (160,000, tax 16,000), as 03-32 totals them, and its 001 line under it the one sale.
+    ''' </summary>
+    <Fact>
+    Public Sub TheBreakdownCountsASaleOnASubAccount()
+        Dim rows As New List(Of String)()
+        Dim job As New BMenuJob(Function(f)
+                                    If f.GetType().Name <> "frmZaiKcShohizeiErrorCheckKikanSettei" Then Return False
+                                    DirectCast(f.Controls.Find("uclFromCheckKikan", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                    DirectCast(f.Controls.Find("uclToCheckKikan", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                    DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
+                                    Return True
+                                End Function)
+        Try
+            PMsPage01JobTests.Exec("UPDATE M_ZaiKanjoKamoku SET HojoShiyoKbn = 1, SpaceHojoShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 5")
+            PMsPage01JobTests.Exec("INSERT INTO M_ZaiHojoKamoku (JimushoID, NaibuID, KamokuNaibuID, HojoCode, HojoNaibuID, HojoName, HyojiName, DeleteKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 5, '001', 1, N'東京', N'東京', 0, 'zai01', '2026-04-01')")
+            For Each v In {"99323,1,110000,11000", "99324,0,50000,5000"}
+                Dim x As String() = v.Split(","c)
+                PMsPage01JobTests.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
+                                       "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
+                                       "VALUES ('0001', 1, " & x(0) & ", 0, '0', " & x(0) & ", '2026-04-10', 2, 0, " & x(2) & ", " & x(2) & ", 0, 0, '0', '0', 0, '2', 5, " & x(1) & ", " & x(2) & ", " & x(2) & ", " & x(3) & ", 0, '1', '5', 10, '1', " & x(2) & ", N'K10売上', 0, 1)")
+            Next
+            job.Run("mnuKcShohizeiUchiwakeCheck", Sub(screen)
+                                                      Dim sheet = screen.Controls.Find("shtKazeiList", True).OfType(Of Sheet)().First(Function(s) s.Visible)
+                                                      Dim view = BMenuJob.GridView(sheet)
+                                                      Dim columns = {"コード", "税抜取引 本体金額", "消費税"}.Select(Function(h) view.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible AndAlso c.HeaderText = h).Index).ToArray()
+                                                      For r As Integer = 0 To view.RowCount - 1
+                                                          rows.Add(String.Join(" ", columns.Select(Function(c) Convert.ToString(view(c, r).FormattedValue))))
+                                                      Next
+                                                  End Sub)
+        Finally
+            PMsPage01JobTests.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (99323, 99324)")
+            PMsPage01JobTests.Exec("DELETE FROM M_ZaiHojoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 5")
+            PMsPage01JobTests.Exec("UPDATE M_ZaiKanjoKamoku SET HojoShiyoKbn = 0, SpaceHojoShiyoKbn = 0 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 5")
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal({"511 160,000 16,000", "001 110,000 11,000"}, rows.ToArray())
+    End Sub
+
+    ''' <summary>
     ''' 10-41 仕訳エラーチェック: a pattern as its setting screen stores it (amounts 100,000 to 999,999,999, the rest left as
     ''' the screen clears it), its 実行 clicked in the pattern grid (the cell then shows a tick), 当期 4/1 to 4/30 typed (the end day 30 typed again after a click
     ''' before its digits, which its two-digit box refuses) and F10 開始: the error list shows the
