@@ -3580,7 +3580,9 @@ GO
 -- UP_ZaiFw2DenpyoSearch: the voucher search, in the columns of C_ZaiShiwakeSearchKekkaInfo (the voucher's columns, and the
 -- codes and names of the accounts, sub-accounts, departments, tax categories (whether taxable, whether billing), input kinds
 -- (M_ZaiKbnNameInfo 1) and rates of both sides, and the voucher's
--- year and month KiKbn/Tsukisu in the current year's months, 13 for a settlement voucher, and each side's two lines of tax words
+-- year and month KiKbn/Tsukisu in the current year's months, 13 for a settlement voucher, whether the client is exempt from
+-- the tax (IsMenzei, as V_ZaiShiwakeDenpyoOutput gives it; 028 ZaiShShohyoHozonchoOutputCreateLogic keeps the vouchers of
+-- IsMenzei 0), and each side's two lines of tax words
 -- (input kind and tax category; rate, as SetJoGedanShohizeiKbn words them by name), as 031 ZaiFw2DenpyoSearchLogic
 -- sets them for its other searches; 084 ZaiSwCheckListOutputCreateLogic reads them). Conditions, each left
 -- out when not given (0, -1, '' or NULL): the dates @DenpyoDateYear/Month/DayFrom-To (month 13, the settlement month, on the
@@ -3648,10 +3650,13 @@ SELECT D.JimushoID, D.NaibuID, D.SerialNumber, D.DeleteKbn, D.KessanKbn, D.Naibu
        CASE WHEN ISNULL(KashiC.HyojiName2, '') IN ('', N'不', N'輸', N'ヒ', N'非') THEN ISNULL(KashiC.HyojiName2, '') ELSE ISNULL(KashiN.KbnNameItemName2, '') + ' ' + KashiC.HyojiName2 END AS KashiJodanInputKazeiKbnName,
        CASE WHEN KashiZ.Zeiritsu <> 0 OR D.KashiZeiritsuKbn = '9' THEN REPLACE(REPLACE(KashiZ.ZeiritsuName, '0%', '%'), '.0%', '%') ELSE '' END AS KashiGedanZeiritsuKbnName,
        T.KiKbn AS KiKbn,
-       T.Tsukisu AS Tsukisu
+       T.Tsukisu AS Tsukisu,
+       CAST(CASE WHEN KI.KazeiKbn = '0' AND ISNULL(BI.MenzeiShohizeiCalcKbn, 0) = 0 THEN 1 ELSE 0 END AS bit) AS IsMenzei
   FROM M_ZaiShiwakeDenpyo AS D
   LEFT JOIN UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, 1) AS T ON CAST(D.DenpyoDate AS datetime) BETWEEN T.KikanFrom AND T.KikanTo
         AND ((T.Tsukisu = 13 AND T.KiKbn = 1 AND D.KessanKbn = '2') OR (NOT (T.Tsukisu = 13 AND T.KiKbn = 1) AND ISNULL(D.KessanKbn, '0') <> '2'))
+  LEFT JOIN M_CmmKomonsakiInfo AS KI ON KI.JimushoID = D.JimushoID AND KI.NaibuID = D.NaibuID
+  LEFT JOIN M_ZaiBasicInfo AS BI ON BI.JimushoID = D.JimushoID AND BI.NaibuID = D.NaibuID
   LEFT JOIN M_ZaiKanjoKamoku AS KariK ON KariK.JimushoID = D.JimushoID AND KariK.NaibuID = D.NaibuID AND KariK.KamokuNaibuID = D.KariKamokuNaibuID
   LEFT JOIN M_ZaiHojoKamoku AS KariH ON KariH.JimushoID = D.JimushoID AND KariH.NaibuID = D.NaibuID AND KariH.KamokuNaibuID = D.KariKamokuNaibuID AND KariH.HojoNaibuID = D.KariHojoNaibuID
   LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS KariB ON KariB.JimushoID = D.JimushoID AND KariB.NaibuID = D.NaibuID AND KariB.BumonNaibuID = D.KariBumonNaibuID

@@ -74,6 +74,15 @@ Public Class ShTaxSheetJobTests
         Assert.Matches(New Regex(" Kani\(13\): +1,700\r?$", RegexOptions.Multiline), text)
     End Sub
 
+    ''' <summary>03-42 証憑保存帳 after the same vouchers: F9 prints the purchase (課税仕入, 611 from 131, 22,000), not the sale.</summary>
+    <Fact>
+    Public Sub TheVoucherBookPrintsThePurchase()
+        Dim text As String = PrintedAfterASaleAndAPurchase("mnuShShohyoHozonchoOutput", "ZaiShShohyoHozonchoOutputEdit")
+        Assert.Matches(New Regex(" KariKamokuCode: 611\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" Kingaku: 22,000\r?$", RegexOptions.Multiline), text)
+        Assert.DoesNotMatch(New Regex(" KashiKamokuCode: 511\r?$", RegexOptions.Multiline), text)
+    End Sub
+
     Private Shared Function PrintedAfterASaleAndAPurchase(ByVal job As String, ByVal editClass As String) As String
         Dim texts As String() = Nothing
         Dim run As New BMenuJob(Function(f) False)
