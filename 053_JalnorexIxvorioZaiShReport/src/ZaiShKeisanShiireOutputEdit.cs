@@ -81,7 +81,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
         private GrapeCity.ActiveReports.SectionReportModel.TextBox ZeinukiTorihikiShohizeiGokei;
         private GrapeCity.ActiveReports.SectionReportModel.TextBox ZeikomiTorihikiKingakuGokei;
         private GrapeCity.ActiveReports.SectionReportModel.TextBox ZeikomiTorihikiFurikaeShohizeiGokei;
-        private GrapeCity.ActiveReports.SectionReportModel.TextBox ZeinukiZeikomiKingakuGokei;
+        private GrapeCity.ActiveReports.SectionReportModel.TextBox TotalKingakuGokei;
         #endregion
 
         /// <summary>帳票データ（ReportStart で設定し ReportEnd で解放する）</summary>
@@ -97,7 +97,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
         private static readonly string[] kingakuFields = { "ZeinukiTorihikiKingaku", "ZeinukiTorihikiShohizei", "ZeikomiTorihikiKingaku", "ZeikomiTorihikiFurikaeShohizei", "TotalKingaku" };
 
         /// <summary>合計の項目（見出し行の列）</summary>
-        private static readonly string[] gokeiFields = { "ZeinukiTorihikiKingakuGokei", "ZeinukiTorihikiShohizeiGokei", "ZeikomiTorihikiKingakuGokei", "ZeikomiTorihikiFurikaeShohizeiGokei", "ZeinukiZeikomiKingakuGokei" };
+        private static readonly string[] gokeiFields = { "ZeinukiTorihikiKingakuGokei", "ZeinukiTorihikiShohizeiGokei", "ZeikomiTorihikiKingakuGokei", "ZeikomiTorihikiFurikaeShohizeiGokei" };
 
         public ZaiShKeisanShiireOutputEdit()
         {
@@ -136,6 +136,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             {
                 ((TextBox)this.ReportFooter.Controls[name]).OutputFormat = GetOutputFormat("#,##0");
             }
+            this.TotalKingakuGokei.OutputFormat = GetOutputFormat("#,##0");
 
             this.Page.SummaryRunning = SummaryRunning.All;
             this.Page.SummaryType = SummaryType.PageCount;
@@ -183,6 +184,9 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             {
                 ((TextBox)this.ReportFooter.Controls[name]).Value = gokei != null ? gokei.Compute("Sum(" + name.Substring(0, name.Length - 5) + ")", "") : null;
             }
+            // 合計列の合計は明細の合計金額の和（科目の合計金額を持つ行: 補助の行、同じ科目の2行目（TotalKingakuKbn 1）、
+            // 貸借科目（2）を除く。10-32 の画面が合計金額を出す行）。税率別合計行の ZeinukiZeikomiKingaku は税込（売上は税抜）金額で、この列の合計ではない
+            this.TotalKingakuGokei.Value = ((DataTable)this.DataSource).Compute("Sum(TotalKingaku)", "IsNull(TotalKingakuKbn, 0) = 0 AND IsNull(KamokuKbn, '0') = '0'");
         }
 
         private void ZaiShKeisanShiireOutputEdit_ReportEnd(object sender, EventArgs e)
@@ -231,7 +235,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.ZeinukiTorihikiShohizeiGokei = new GrapeCity.ActiveReports.SectionReportModel.TextBox();
             this.ZeikomiTorihikiKingakuGokei = new GrapeCity.ActiveReports.SectionReportModel.TextBox();
             this.ZeikomiTorihikiFurikaeShohizeiGokei = new GrapeCity.ActiveReports.SectionReportModel.TextBox();
-            this.ZeinukiZeikomiKingakuGokei = new GrapeCity.ActiveReports.SectionReportModel.TextBox();
+            this.TotalKingakuGokei = new GrapeCity.ActiveReports.SectionReportModel.TextBox();
             // 
             // PageHeader
             // 
@@ -248,7 +252,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             // 
             // ReportFooter
             // 
-            this.ReportFooter.Controls.AddRange(new GrapeCity.ActiveReports.SectionReportModel.ARControl[] { this.lblGokei, this.ZeinukiTorihikiKingakuGokei, this.ZeinukiTorihikiShohizeiGokei, this.ZeikomiTorihikiKingakuGokei, this.ZeikomiTorihikiFurikaeShohizeiGokei, this.ZeinukiZeikomiKingakuGokei });
+            this.ReportFooter.Controls.AddRange(new GrapeCity.ActiveReports.SectionReportModel.ARControl[] { this.lblGokei, this.ZeinukiTorihikiKingakuGokei, this.ZeinukiTorihikiShohizeiGokei, this.ZeikomiTorihikiKingakuGokei, this.ZeikomiTorihikiFurikaeShohizeiGokei, this.TotalKingakuGokei });
             this.ReportFooter.Height = 0.25F;
             this.ReportFooter.Name = "ReportFooter";
             this.ReportFooter.CanGrow = false;
@@ -578,15 +582,15 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.ZeikomiTorihikiFurikaeShohizeiGokei.Top = 0F;
             this.ZeikomiTorihikiFurikaeShohizeiGokei.Width = 1.72F;
             // 
-            // ZeinukiZeikomiKingakuGokei
+            // TotalKingakuGokei
             // 
-            this.ZeinukiZeikomiKingakuGokei.Height = 0.2F;
-            this.ZeinukiZeikomiKingakuGokei.Left = 9.28F;
-            this.ZeinukiZeikomiKingakuGokei.Name = "ZeinukiZeikomiKingakuGokei";
-            this.ZeinukiZeikomiKingakuGokei.Style = "text-align: right";
-            this.ZeinukiZeikomiKingakuGokei.Text = "";
-            this.ZeinukiZeikomiKingakuGokei.Top = 0F;
-            this.ZeinukiZeikomiKingakuGokei.Width = 1.72F;
+            this.TotalKingakuGokei.Height = 0.2F;
+            this.TotalKingakuGokei.Left = 9.28F;
+            this.TotalKingakuGokei.Name = "TotalKingakuGokei";
+            this.TotalKingakuGokei.Style = "text-align: right";
+            this.TotalKingakuGokei.Text = "";
+            this.TotalKingakuGokei.Top = 0F;
+            this.TotalKingakuGokei.Width = 1.72F;
             // 
             // ZaiShKeisanShiireOutputEdit
             // 

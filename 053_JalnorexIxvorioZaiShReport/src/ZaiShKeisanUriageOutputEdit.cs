@@ -87,7 +87,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
         private GrapeCity.ActiveReports.SectionReportModel.TextBox HiKazeiGokei;
         private GrapeCity.ActiveReports.SectionReportModel.TextBox HiKazeiYushutsuGokei;
         private GrapeCity.ActiveReports.SectionReportModel.TextBox KazeiUriagedakaGokei;
-        private GrapeCity.ActiveReports.SectionReportModel.TextBox ZeinukiZeikomiKingakuGokei;
+        private GrapeCity.ActiveReports.SectionReportModel.TextBox TotalKingakuGokei;
         #endregion
 
         /// <summary>帳票データ（ReportStart で設定し ReportEnd で解放する）</summary>
@@ -103,7 +103,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
         private static readonly string[] kingakuFields = { "ZeinukiTorihikiKingaku", "ZeikomiTorihikiKingaku", "Yushutsu", "Hikazei", "HiKazeiYushutsu", "KazeiUriagedaka", "TotalKingaku" };
 
         /// <summary>合計の項目（見出し行の列）</summary>
-        private static readonly string[] gokeiFields = { "ZeinukiTorihikiKingakuGokei", "ZeikomiTorihikiKingakuGokei", "YushutsuGokei", "HiKazeiGokei", "HiKazeiYushutsuGokei", "KazeiUriagedakaGokei", "ZeinukiZeikomiKingakuGokei" };
+        private static readonly string[] gokeiFields = { "ZeinukiTorihikiKingakuGokei", "ZeikomiTorihikiKingakuGokei", "YushutsuGokei", "HiKazeiGokei", "HiKazeiYushutsuGokei", "KazeiUriagedakaGokei" };
 
         public ZaiShKeisanUriageOutputEdit()
         {
@@ -142,6 +142,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             {
                 ((TextBox)this.ReportFooter.Controls[name]).OutputFormat = GetOutputFormat("#,##0");
             }
+            this.TotalKingakuGokei.OutputFormat = GetOutputFormat("#,##0");
 
             this.Page.SummaryRunning = SummaryRunning.All;
             this.Page.SummaryType = SummaryType.PageCount;
@@ -189,6 +190,9 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             {
                 ((TextBox)this.ReportFooter.Controls[name]).Value = gokei != null ? gokei.Compute("Sum(" + name.Substring(0, name.Length - 5) + ")", "") : null;
             }
+            // 合計列の合計は明細の合計金額の和（科目の合計金額を持つ行: 補助の行、同じ科目の2行目（TotalKingakuKbn 1）、
+            // 貸借科目（2）を除く。10-32 の画面が合計金額を出す行）。税率別合計行の ZeinukiZeikomiKingaku は税込（売上は税抜）金額で、この列の合計ではない
+            this.TotalKingakuGokei.Value = ((DataTable)this.DataSource).Compute("Sum(TotalKingaku)", "IsNull(TotalKingakuKbn, 0) = 0 AND IsNull(KamokuKbn, '0') = '0'");
         }
 
         private void ZaiShKeisanUriageOutputEdit_ReportEnd(object sender, EventArgs e)
@@ -243,7 +247,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.HiKazeiGokei = new GrapeCity.ActiveReports.SectionReportModel.TextBox();
             this.HiKazeiYushutsuGokei = new GrapeCity.ActiveReports.SectionReportModel.TextBox();
             this.KazeiUriagedakaGokei = new GrapeCity.ActiveReports.SectionReportModel.TextBox();
-            this.ZeinukiZeikomiKingakuGokei = new GrapeCity.ActiveReports.SectionReportModel.TextBox();
+            this.TotalKingakuGokei = new GrapeCity.ActiveReports.SectionReportModel.TextBox();
             // 
             // PageHeader
             // 
@@ -260,7 +264,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             // 
             // ReportFooter
             // 
-            this.ReportFooter.Controls.AddRange(new GrapeCity.ActiveReports.SectionReportModel.ARControl[] { this.lblGokei, this.ZeinukiTorihikiKingakuGokei, this.ZeikomiTorihikiKingakuGokei, this.YushutsuGokei, this.HiKazeiGokei, this.HiKazeiYushutsuGokei, this.KazeiUriagedakaGokei, this.ZeinukiZeikomiKingakuGokei });
+            this.ReportFooter.Controls.AddRange(new GrapeCity.ActiveReports.SectionReportModel.ARControl[] { this.lblGokei, this.ZeinukiTorihikiKingakuGokei, this.ZeikomiTorihikiKingakuGokei, this.YushutsuGokei, this.HiKazeiGokei, this.HiKazeiYushutsuGokei, this.KazeiUriagedakaGokei, this.TotalKingakuGokei });
             this.ReportFooter.Height = 0.25F;
             this.ReportFooter.Name = "ReportFooter";
             this.ReportFooter.CanGrow = false;
@@ -650,15 +654,15 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.KazeiUriagedakaGokei.Top = 0F;
             this.KazeiUriagedakaGokei.Width = 1.229F;
             // 
-            // ZeinukiZeikomiKingakuGokei
+            // TotalKingakuGokei
             // 
-            this.ZeinukiZeikomiKingakuGokei.Height = 0.2F;
-            this.ZeinukiZeikomiKingakuGokei.Left = 9.771F;
-            this.ZeinukiZeikomiKingakuGokei.Name = "ZeinukiZeikomiKingakuGokei";
-            this.ZeinukiZeikomiKingakuGokei.Style = "text-align: right";
-            this.ZeinukiZeikomiKingakuGokei.Text = "";
-            this.ZeinukiZeikomiKingakuGokei.Top = 0F;
-            this.ZeinukiZeikomiKingakuGokei.Width = 1.229F;
+            this.TotalKingakuGokei.Height = 0.2F;
+            this.TotalKingakuGokei.Left = 9.771F;
+            this.TotalKingakuGokei.Name = "TotalKingakuGokei";
+            this.TotalKingakuGokei.Style = "text-align: right";
+            this.TotalKingakuGokei.Text = "";
+            this.TotalKingakuGokei.Top = 0F;
+            this.TotalKingakuGokei.Width = 1.229F;
             // 
             // ZaiShKeisanUriageOutputEdit
             // 

@@ -74,7 +74,7 @@ Public Class ShKeisanReportTests
         Assert.Matches(New Regex("=== Page 1 / 1 ", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" HyojiName: 仕入高\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" ZeinukiTorihikiShohizei: 30,000\r?$", RegexOptions.Multiline), text)
-        Assert.Matches(New Regex(" ZeinukiZeikomiKingakuGokei: 330,000\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" TotalKingakuGokei: 330,000\r?$", RegexOptions.Multiline), text)
     End Sub
 
 End Class

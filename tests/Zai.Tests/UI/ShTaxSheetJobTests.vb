@@ -74,6 +74,15 @@ Public Class ShTaxSheetJobTests
         Assert.Matches(New Regex(" Kani\(13\): +1,700\r?$", RegexOptions.Multiline), text)
     End Sub
 
+    ''' <summary>03-32 計算内訳表 after the same vouchers: each page's 合計 column totals its rows (課税売上 110,000; 課税仕入 22,000,
+    ''' not the purchase's tax-inclusive 24,200).</summary>
+    <Fact>
+    Public Sub TheCalculationSheetsTotalColumnAddsItsRows()
+        Dim text As String = PrintedAfterASaleAndAPurchase("mnuShKeisanOutput", "ZaiShKeisanKazeiHyojunOutputEditControl")
+        Dim totals As String() = Regex.Matches(text, " TotalKingaku(?:Gokei)?: +([\d,]+)\r?$", RegexOptions.Multiline).Cast(Of Match)().Select(Function(m) m.Value.Trim()).ToArray()
+        Assert.Equal({"TotalKingaku: 110,000", "TotalKingakuGokei: 110,000", "TotalKingaku: 22,000", "TotalKingakuGokei: 22,000"}, totals)
+    End Sub
+
     ''' <summary>03-42 証憑保存帳 after the same vouchers: F9 prints the purchase (課税仕入, 611 from 131, 22,000), not the sale.</summary>
     <Fact>
     Public Sub TheVoucherBookPrintsThePurchase()
