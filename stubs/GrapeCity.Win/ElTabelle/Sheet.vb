@@ -830,7 +830,12 @@ Namespace GrapeCity.Win.ElTabelle
             MyBase.New()
             ColumnHeaders = New HeaderArea() With {.Owner = Me, .IsColumnHeaders = True}
             RowHeaders = New HeaderArea() With {.Owner = Me}
-            AddHandler View.RowHeaderMouseClick, Sub(s, e) RowHeaders.OnHeaderClick(New ClickEventArgs(New Position(-1, e.RowIndex)))
+            ' Mono's DataGridView raises no RowHeaderMouseClick (a click on a row header gives MouseDown and MouseUp only):
+            ' the row header click is read off MouseUp's hit test.
+            AddHandler View.MouseUp, Sub(s, e)
+                                         Dim hit As DataGridView.HitTestInfo = View.HitTest(e.X, e.Y)
+                                         If hit.Type = DataGridViewHitTestType.RowHeader Then RowHeaders.OnHeaderClick(New ClickEventArgs(New Position(-1, hit.RowIndex)))
+                                     End Sub
             AddHandler View.ColumnHeaderMouseClick, Sub(s, e) ColumnHeaders.OnHeaderClick(New ClickEventArgs(New Position(e.ColumnIndex, -1)))
             AddHandler View.CellPainting, AddressOf PaintMerged
         End Sub

@@ -45,11 +45,12 @@ Public Class KcCheckJobTests
 
     ''' <summary>
     ''' 10-32 after a sale on 511's sub-account 001 (110,000, set up as 01-33 stores it) and one on 511 itself (50,000):
-    ''' 売上高's line holds both (160,000, tax 16,000), as 03-32 totals them, and its 001 line under it the one sale.
+    ''' 売上高's line holds both (160,000, tax 16,000), as 03-32 totals them; a click on its row header (＋) shows its 001
+    ''' line under it with the one sale.
     ''' </summary>
     <Fact>
     Public Sub TheBreakdownCountsASaleOnASubAccount()
-        Dim rows As New List(Of String)()
+        Dim shown As New List(Of String)()
         Dim job As New BMenuJob(Function(f)
                                     If f.GetType().Name <> "frmZaiKcShohizeiErrorCheckKikanSettei" Then Return False
                                     DirectCast(f.Controls.Find("uclFromCheckKikan", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
@@ -70,9 +71,14 @@ Public Class KcCheckJobTests
                                                       Dim sheet = screen.Controls.Find("shtKazeiList", True).OfType(Of Sheet)().First(Function(s) s.Visible)
                                                       Dim view = BMenuJob.GridView(sheet)
                                                       Dim columns = {"コード", "税抜取引 本体金額", "消費税"}.Select(Function(h) view.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible AndAlso c.HeaderText = h).Index).ToArray()
-                                                      For r As Integer = 0 To view.RowCount - 1
-                                                          rows.Add(String.Join(" ", columns.Select(Function(c) Convert.ToString(view(c, r).FormattedValue))))
+                                                      Dim rows = Function() String.Join("|", view.Rows.Cast(Of DataGridViewRow)().Where(Function(r) r.Visible).Select(Function(r) String.Join(" ", columns.Select(Function(c) Convert.ToString(r.Cells(c).FormattedValue)))))
+                                                      shown.Add(rows())
+                                                      Dim header As System.Drawing.Rectangle = view.GetCellDisplayRectangle(-1, 0, False)
+                                                      For Each m In {"OnMouseDown", "OnMouseUp"}
+                                                          GetType(DataGridView).GetMethod(m, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view, {New MouseEventArgs(MouseButtons.Left, 1, header.X + header.Width \ 2, header.Y + header.Height \ 2, 0)})
                                                       Next
+                                                      Application.DoEvents()
+                                                      shown.Add(rows())
                                                   End Sub)
         Finally
             PMsPage01JobTests.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (99323, 99324)")
@@ -80,7 +86,7 @@ Public Class KcCheckJobTests
             PMsPage01JobTests.Exec("UPDATE M_ZaiKanjoKamoku SET HojoShiyoKbn = 0, SpaceHojoShiyoKbn = 0 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 5")
         End Try
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
-        Assert.Equal({"511 160,000 16,000", "001 110,000 11,000"}, rows.ToArray())
+        Assert.Equal({"511 160,000 16,000", "511 160,000 16,000|001 110,000 11,000"}, shown.ToArray())
     End Sub
 
     ''' <summary>
