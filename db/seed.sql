@@ -374,17 +374,31 @@ UPDATE M_ZaiOutputStyle SET YosanKanriHyoKessanShiwakeKbn = 0, YosanKanriHyoTann
 -- refused NULL with 予約印刷時の金額単位にエラーデータがあります。; no output reads the unit)
 UPDATE M_ZaiOutputStyle SET BSPLKoseiTanniKbn = N'0' WHERE JimushoID = N'0001' AND NaibuID = 1;
 
--- the client's closing statement (M_ZaiKessansho), as client creation makes it with nothing entered but the statements'
--- titles the cover prints (those 006 frmZaiKsHyoshi.CreateKessanshoInitialData gives a client without the row); 006
--- frmZaiKsInput writes its output settings into this row at Load;
+-- the client's closing statement (M_ZaiKessansho), as client creation makes it with nothing entered: of the values 006
+-- frmZaiKsHyoshi.CreateKessanshoInitialData gives a client without the row, the statements' titles the cover prints, the
+-- 役員等 page's texts and eras and the equity statement's title, and the client's name on the 役員等 page (its registered
+-- name, Kbn 0), which that page writes only when the user leaves it (006 frmZaiKsYakuin.GetData) and 004
+-- ZaiKsKessanshoYakuinOutputEditSub prints from this row; 006 frmZaiKsInput writes its output settings into this row at Load;
 INSERT INTO M_ZaiKessansho (JimushoID, NaibuID, HyodaiKessan, HyodaiChukan, HyodaiShihanki1, HyodaiShihanki2, HyodaiShihanki3, HyodaiShihanki4, HyodaiHikakuKessan, HyodaiHikakuChukan, HyodaiHikakuShihanki1, HyodaiHikakuShihanki2, HyodaiHikakuShihanki3, HyodaiHikakuShihanki4, LastUpdateUserID, LastUpdateTime)
   VALUES (N'0001', 1, N'決算報告書', N'中間決算報告書', N'第１四半期決算報告書', N'第２四半期決算報告書', N'第３四半期決算報告書', N'第４四半期決算報告書', N'比較決算報告書', N'中間比較決算報告書', N'第１四半期比較決算報告書', N'第２四半期比較決算報告書', N'第３四半期比較決算報告書', N'第４四半期比較決算報告書', N'zai01', N'2026-04-01');
+UPDATE M_ZaiKessansho SET YakuinText1 = N'以上の通り提出します', YakuinText2 = N'以上の決算書を公正妥当な監査基準により監査し', YakuinText3 = N'                            いずれも適法正確なる事を証明する。', GengoKbn1 = N'4', GengoKbn2 = N'4',
+  YakuinkomonsakiNameKbn = 0, YakuinkomonsakiName = N'サンプル商事株式会社', KabunushiShihontoHendoKeisanshoTitle = N'株主資本等変動計算書' WHERE JimushoID = N'0001' AND NaibuID = 1;
 -- and its 23 equity lines (M_ZaiKessanshoKabunushi, Renban 1-23, nothing entered; Load totals rows 2-21 into row 22)
 INSERT INTO M_ZaiKessanshoKabunushi (JimushoID, NaibuID, Renban, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 1, N'zai01', N'2026-04-01'), (N'0001', 1, 2, N'zai01', N'2026-04-01'), (N'0001', 1, 3, N'zai01', N'2026-04-01'), (N'0001', 1, 4, N'zai01', N'2026-04-01'), (N'0001', 1, 5, N'zai01', N'2026-04-01'), (N'0001', 1, 6, N'zai01', N'2026-04-01'), (N'0001', 1, 7, N'zai01', N'2026-04-01'), (N'0001', 1, 8, N'zai01', N'2026-04-01'), (N'0001', 1, 9, N'zai01', N'2026-04-01'), (N'0001', 1, 10, N'zai01', N'2026-04-01'), (N'0001', 1, 11, N'zai01', N'2026-04-01'), (N'0001', 1, 12, N'zai01', N'2026-04-01'), (N'0001', 1, 13, N'zai01', N'2026-04-01'), (N'0001', 1, 14, N'zai01', N'2026-04-01'), (N'0001', 1, 15, N'zai01', N'2026-04-01'), (N'0001', 1, 16, N'zai01', N'2026-04-01'), (N'0001', 1, 17, N'zai01', N'2026-04-01'), (N'0001', 1, 18, N'zai01', N'2026-04-01'), (N'0001', 1, 19, N'zai01', N'2026-04-01'), (N'0001', 1, 20, N'zai01', N'2026-04-01'), (N'0001', 1, 21, N'zai01', N'2026-04-01'), (N'0001', 1, 22, N'zai01', N'2026-04-01'), (N'0001', 1, 23, N'zai01', N'2026-04-01');
 -- the names of the lines the equity page names (006 frmZaiKsKabunushiShihon: row 0 the opening balance it adds the
 -- year's changes to, row 1 the heading of the changes, row 21 their total, row 22 the closing balance; 031
--- ZaiTransferLogic finds the opening and closing lines by these names); the other lines the user names
-UPDATE M_ZaiKessanshoKabunushi SET LineItemName = CASE Renban WHEN 1 THEN N'当期首残高' WHEN 2 THEN N'当期変動額' WHEN 22 THEN N'当期変動額合計' ELSE N'当期末残高' END WHERE JimushoID = N'0001' AND NaibuID = 1 AND Renban IN (1, 2, 22, 23);
+-- ZaiTransferLogic finds the opening and closing lines by these names) and line 15, the year's net income (006
+-- frmZaiKsInput.F9 / SonekiCheck check its 純資産合計 against the element UchiTokiJunSoneki); the other lines the user names
+UPDATE M_ZaiKessanshoKabunushi SET LineItemName = CASE Renban WHEN 1 THEN N'当期首残高' WHEN 2 THEN N'当期変動額' WHEN 15 THEN N'当期純利益' WHEN 22 THEN N'当期変動額合計' ELSE N'当期末残高' END WHERE JimushoID = N'0001' AND NaibuID = 1 AND Renban IN (1, 2, 15, 22, 23);
+-- where the equity statement quotes its amounts from (M_ZaiKabunushiInyoSettei, the office's; 032
+-- ZaiKsKessanHokokushoLogic.KabunushiShihonInnyo, which 006 frmZaiKsInput.GetKabunushiShihon runs at Load and the page's
+-- F7 金額引用; column letter and line as the page keys them, "H15" 繰越利益剰余金 of line 15), plainest: 繰越利益剰余金's
+-- opening balance (kind 1) and closing balance (2) on lines 1 and 23, and the year's net income on line 15 as the change in
+-- the total うち当期純損益 (3); ZandakaKbn 1 reads the totals' balances by element, the debit/credit sides are blank (3)
+INSERT INTO M_ZaiKabunushiInyoSettei (JimushoID, ColumnID, RowID, Renban, KariSettei, KariKamokuKbn, KashiSettei, KashiKamokuKbn, ZandakaSettei, ZandakaKbn, InyoSetteiShurui, SeifuKbn, KariIcchiKbn, KashiIcchiKbn, LastUpdateUserID, LastUpdateTime) VALUES
+  (N'0001', N'H', N'1', 1, N'', N'3', N'', N'3', N'KurikoshiRiekiJoyokin', N'1', N'1', N'P', N'1', N'1', N'zai01', N'2026-04-01'),
+  (N'0001', N'H', N'15', 1, N'', N'3', N'', N'3', N'UchiTokiJunSoneki', N'1', N'3', N'P', N'1', N'1', N'zai01', N'2026-04-01'),
+  (N'0001', N'H', N'23', 1, N'', N'3', N'', N'3', N'KurikoshiRiekiJoyokin', N'1', N'2', N'P', N'1', N'1', N'zai01', N'2026-04-01');
 
 -- billing (invoice) kinds of the office, read by ZaiFwSeikyuKbnLogic: ControlKbn 0 plain, 2 transitional measure;
 -- SeikyuKbn 1 qualified invoice (the default on purchases), 2 not subject (what lines without invoices must hold, hidden

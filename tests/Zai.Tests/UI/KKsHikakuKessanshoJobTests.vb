@@ -61,6 +61,8 @@ Public Class KKsHikakuKessanshoJobTests
                 job.Run("mnuKsHikakuKessanshoInput", Sub(screen) BMenuJob.Press(screen, 9))
             Finally
                 Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", Serial)
+                ' F9 saved the equity statement's figures the screen quoted from the voucher
+                M2KsKessanshoJobTests.ClearEquityAmounts(con)
                 For Each table As String In empty
                     Exec(con, "DELETE FROM " & table & " WHERE JimushoID = '0001' AND NaibuID = 1")
                 Next

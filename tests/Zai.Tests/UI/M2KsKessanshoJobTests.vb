@@ -14,7 +14,9 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' 仮払消費税 (191, a consumption-tax element account) against 現金 the balance sheet prints that balance too; with one of
 ''' 現金 against 買掛金 (a liability, so the two-column sheet pads its shorter side with copies of its blank line) it prints
 ''' the liability too, and the sheet's totals balance: 資産 126,000 against 負債純資産 126,000, 純資産 the year's profit
-''' of 110,000.
+''' of 110,000. F9 asks no 株主資本等変動計算書の金額が貸借対照表と一致しません for these vouchers alone: the equity statement
+''' quotes the year's net income (its line 当期純利益) and 繰越利益剰余金 at the year's end, 純資産合計 110,000; page 4
+''' (役員等) prints its texts and the client's name.
 ''' </summary>
 <Collection("Database")>
 Public Class M2KsKessanshoJobTests
@@ -61,10 +63,12 @@ Public Class M2KsKessanshoJobTests
             Finally
                 J02GtOutputJobTests.DeleteVoucher(con)
                 J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (99931, 99932)")
+                ClearEquityAmounts(con)
             End Try
         End Using
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
         Assert.DoesNotContain(job.Messages, Function(m) m.Contains("エラー"))
+        Assert.DoesNotContain(job.Messages, Function(m) m.Contains("一致しません"))
         Assert.True(output, "F9 opened no output dialog")
         Assert.Equal("決算書を出力します。出力する帳表、出力の種類、金額単位を選んでください。", guide)
         Assert.True(closed, "F12 left the screen open")
@@ -86,6 +90,16 @@ Public Class M2KsKessanshoJobTests
         ' The income statement's profit lines.
         Assert.Matches(New Regex(" KamokuNameL1: 営\s+業\s+損\s+益\r?\n(?:.*\r?\n)*?.* KingakuL: 110,000\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" KamokuNameL1: 当\s+期\s+純\s+損\s+益\r?\n(?:.*\r?\n)*?.* KingakuL: 110,000\r?$", RegexOptions.Multiline), text)
+        ' The equity statement: the year's net income and the closing balance, each in 純資産合計.
+        Assert.Matches(New Regex(" KamokuNameS: 当期純利益\r?\n(?:.*\r?\n)*?.* JunShisanGokei: 110,000\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" KamokuNameL: 当期末残高\r?\n(?:.*\r?\n)*?.* JunShisanGokei: 110,000\r?$", RegexOptions.Multiline), text)
+        ' Page 4 (役員等).
+        Assert.Matches(New Regex(" YakuinText1: 以上の通り提出します\r?\n(?:.*\r?\n)*?.* KomonsakiName: サンプル商事株式会社\r?$", RegexOptions.Multiline), text)
+    End Sub
+
+    ''' <summary>Puts the client's equity lines back as seeded (names of lines 1, 2, 15, 22, 23, no amounts).</summary>
+    Friend Shared Sub ClearEquityAmounts(ByVal con As SqlConnection)
+        J02GtOutputJobTests.Exec(con, "UPDATE M_ZaiKessanshoKabunushi SET Shihonkin = NULL, ShihonJunbikin = NULL, SonotaShihonjoyokin = NULL, ShihonjoyokinGokei = NULL, RiekiJunbikin = NULL, Tsumitatekin1 = NULL, Tsumitatekin2 = NULL, KurinobeRiekiJoyokin = NULL, RiekiJoyokinGokei = NULL, JikoKabusiki = NULL, KabunushiShihonGokei = NULL, SonotaYukashokenHyokasagakukin = NULL, KurinobeHedgeSonneki = NULL, HyokaKansanSagakutoGokei = NULL, ShinkabuYoyakuken = NULL, JunShisanGokei = NULL, LineItemName = CASE WHEN Renban IN (1, 2, 15, 22, 23) THEN LineItemName END WHERE JimushoID = '0001' AND NaibuID = 1")
     End Sub
 
     ''' <summary>
@@ -169,7 +183,7 @@ Public Class M2KsKessanshoJobTests
         Finally
             Using con As SqlConnection = Connection.Create("Pap05DB")
                 con.Open()
-                J02GtOutputJobTests.Exec(con, "UPDATE M_ZaiKessanshoKabunushi SET Shihonkin = NULL, ShihonJunbikin = NULL, SonotaShihonjoyokin = NULL, ShihonjoyokinGokei = NULL, RiekiJunbikin = NULL, Tsumitatekin1 = NULL, Tsumitatekin2 = NULL, KurinobeRiekiJoyokin = NULL, RiekiJoyokinGokei = NULL, JikoKabusiki = NULL, KabunushiShihonGokei = NULL, SonotaYukashokenHyokasagakukin = NULL, KurinobeHedgeSonneki = NULL, HyokaKansanSagakutoGokei = NULL, ShinkabuYoyakuken = NULL, JunShisanGokei = NULL, LineItemName = CASE WHEN Renban IN (1, 2, 22, 23) THEN LineItemName END WHERE JimushoID = '0001' AND NaibuID = 1")
+                ClearEquityAmounts(con)
             End Using
         End Try
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
