@@ -136,8 +136,9 @@ Public Class M2KsKessanshoJobTests
 
     ''' <summary>
     ''' With the client's equity-statement choice 0 (株主資本等変動計算書, as 01-31 saves it), 09-31's tree offers the page
-    ''' 株主資本等変動計算書の作成: its grid shows the statement's columns and lines; 1,000,000 typed as 資本金 of 当期首残高 and
-    ''' of 当期末残高, F9 (出力指示) with the statement to be output prints it with that amount.
+    ''' 株主資本等変動計算書の作成: its grid shows the statement's columns and lines; F6 列名変更 names the first reserve 積立金;
+    ''' 1,000,000 typed as 資本金 of 当期首残高 and of 当期末残高, F9 (出力指示) with the statement to be output prints it with
+    ''' that amount and the reserve's name.
     ''' </summary>
     <Fact>
     Public Sub EquityStatementPageTakesAnAmountAndF9PrintsIt()
@@ -149,6 +150,11 @@ Public Class M2KsKessanshoJobTests
         Dim job As New BMenuJob(Function(f)
                                     If f.Name = "frmZaiKsInputShiji" Then
                                         DirectCast(f.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 3
+                                        DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
+                                        Return True
+                                    End If
+                                    If f.Name = "frmZaiKsRetsumeiChange" Then
+                                        f.Controls.Find("txtAfterCoulmn0", True).Single().Text = "積立金"
                                         DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
                                         Return True
                                     End If
@@ -167,6 +173,7 @@ Public Class M2KsKessanshoJobTests
                                                                                 Dim tree As TreeView = DirectCast(screen.Controls.Find("treBase", True).Single(), TreeView)
                                                                                 tree.SelectedNode = tree.Nodes.Find("kabunushi", True).Single()
                                                                                 Application.DoEvents()
+                                                                                BMenuJob.Press(screen, 6)
                                                                                 Dim sheet As Jalnorex.Ixvorio.Framework.UI.JalnorexSheetEx = DirectCast(screen.Controls.Find("shtKessanshoKabunushi", True).Single(), Jalnorex.Ixvorio.Framework.UI.JalnorexSheetEx)
                                                                                 Dim view As DataGridView = sheet.Controls.OfType(Of DataGridView)().Single()
                                                                                 headers = String.Join("|", view.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText))
@@ -184,10 +191,12 @@ Public Class M2KsKessanshoJobTests
             Using con As SqlConnection = Connection.Create("Pap05DB")
                 con.Open()
                 ClearEquityAmounts(con)
+                J02GtOutputJobTests.Exec(con, "UPDATE M_ZaiKessansho SET KabunushiShihonRowName1 = NULL WHERE JimushoID = '0001' AND NaibuID = 1")
             End Using
         End Try
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
         Assert.DoesNotContain(job.Messages, Function(m) m.Contains("エラー"))
+        Assert.Contains("積立金", headers)
         Assert.Contains("資本金", headers)
         Assert.Contains("その他資本剰余金", headers)
         Assert.Contains("純資産合計", headers)
@@ -197,6 +206,7 @@ Public Class M2KsKessanshoJobTests
         Dim text As String = File.ReadAllText(printed(0))
         Assert.Matches(New Regex(" KamokuNameL: 当期首残高\r?\n(?:.*\r?\n)*?.* Shihonkin: 1,000,000\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" KamokuNameL: 当期末残高\r?\n(?:.*\r?\n)*?.* Shihonkin: 1,000,000\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" RowName1: 積立金\r?$", RegexOptions.Multiline), text)
     End Sub
 
 End Class
