@@ -1506,29 +1506,42 @@ SELECT K.JimushoID, K.NaibuID, 14, 1, K.KamokuCode, N'1', N'0', K.KamokuNaibuID,
 -- 月次損益計算表; its table 1 the sales statement): the form's lines are fixed slots (075
 -- ZaiKbRengetsuSonnekihyoEigyoOutputEdit names the accounts of lines 1-6, 8-14 and 17-45; the logic marks lines 1-7 as
 -- sales, 026 GetCheck), so each profit-and-loss account stands in the first slot of its kind: 売上高 line 1, the cost
--- accounts 期首商品棚卸高, 仕入高, 期末商品棚卸高 lines 8-10, 支払手数料 line 17
+-- accounts 期首商品棚卸高, 仕入高, 期末商品棚卸高 lines 8-10, 支払手数料 line 17; and the totals in the slots after each
+-- group that the form leaves unnamed (no name printed for lines 7, 15, 16, 47, 48-53; GetCheck reads 7, 16, 48, 49, 51 and
+-- 53 as the lines where more is better, 46 prints an account's code): 純売上 line 7, 売上原価 15, 売上総利益 16,
+-- 販売費及び一般管理費 47, 営業損益 48 (the line the logic adds its budget and evaluation rows to), 経常損益 51, 当期純損益 53.
+-- Each line quotes its account or total by id (L.Kbn '0' an account, '1' a total), as 621 and 631 are seeded further down.
 INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
-SELECT K.JimushoID, K.NaibuID, 13, 1, L.Renban, 0, N'0', N'P', N'0', N'0', N'0', N'0', N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01'
-  FROM M_ZaiKanjoKamoku AS K
- INNER JOIN (SELECT 511 AS KamokuCode, 1 AS Renban UNION ALL SELECT 621, 8 UNION ALL SELECT 611, 9 UNION ALL SELECT 631, 10 UNION ALL SELECT 741, 17) AS L ON L.KamokuCode = K.KamokuCode
- WHERE K.JimushoID = N'0001' AND K.NaibuID = 1;
+SELECT N'0001', 1, 13, 1, L.Renban, 0, N'0', N'P', N'0', N'0', N'0', N'0', N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01'
+  FROM (SELECT 1 AS Renban UNION ALL SELECT 7 UNION ALL SELECT 8 UNION ALL SELECT 9 UNION ALL SELECT 10 UNION ALL SELECT 15 UNION ALL SELECT 16
+        UNION ALL SELECT 17 UNION ALL SELECT 47 UNION ALL SELECT 48 UNION ALL SELECT 51 UNION ALL SELECT 53) AS L;
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
-SELECT K.JimushoID, K.NaibuID, 13, 1, L.Renban, N'1', N'0', K.KamokuNaibuID, K.KamokuCode, K.KamokuCodeChar, 1, N'zai01', N'2026-04-01'
-  FROM M_ZaiKanjoKamoku AS K
- INNER JOIN (SELECT 511 AS KamokuCode, 1 AS Renban UNION ALL SELECT 621, 8 UNION ALL SELECT 611, 9 UNION ALL SELECT 631, 10 UNION ALL SELECT 741, 17) AS L ON L.KamokuCode = K.KamokuCode
- WHERE K.JimushoID = N'0001' AND K.NaibuID = 1;
+SELECT N'0001', 1, 13, 1, L.Renban, N'1', L.Kbn, L.ID, L.Code, CAST(L.Code AS nvarchar(20)), 1, N'zai01', N'2026-04-01'
+  FROM (SELECT 1 AS Renban, N'0' AS Kbn, 5 AS ID, 511 AS Code UNION ALL SELECT 7, N'1', 13, 13 UNION ALL SELECT 8, N'0', 22, 621
+        UNION ALL SELECT 9, N'0', 6, 611 UNION ALL SELECT 10, N'0', 23, 631 UNION ALL SELECT 15, N'1', 23, 23 UNION ALL SELECT 16, N'1', 25, 25
+        UNION ALL SELECT 17, N'0', 7, 741 UNION ALL SELECT 47, N'1', 24, 24 UNION ALL SELECT 48, N'1', 27, 27 UNION ALL SELECT 51, N'1', 28, 28
+        UNION ALL SELECT 53, N'1', 29, 29) AS L;
 -- the lines of the five-period summary B/S and P/L (report number 11, 026 ZaiKbYoyakuGokiBSPLOutputCreateLogic, 06-41's
--- 要約5期B/S及びP/L; its table 1, lines 1-48 each printed with its name, 075 ZaiKbYoyakuGokiBSPLOutputEdit): 売掛金 line 1, 売上高 line 2
+-- 要約5期B/S及びP/L; its table 1, lines 1-48 each printed with its name, 075 ZaiKbYoyakuGokiBSPLOutputEdit): the lines of the
+-- trial balance (report 5) in their order, numbered from 1 as the form's 48 lines are: each seeded account but 999 in code
+-- order, 資産 after the assets, 負債, 純資産 and 負債純資産 after the liabilities, 売上総利益 after the cost accounts, 営業損益
+-- after 支払手数料, then 材料仕入高, 経常損益 and 当期純損益; each quotes its account or total by id (L.Kbn '0' an account,
+-- '1' a total), as 141, 211, 621, 631 and 811 are seeded further down
 INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
-SELECT K.JimushoID, K.NaibuID, 11, 1, L.Renban, 0, N'0', K.BSPLKbn, N'0', N'0', N'0', N'0', N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01'
-  FROM M_ZaiKanjoKamoku AS K
- INNER JOIN (SELECT 135 AS KamokuCode, 1 AS Renban UNION ALL SELECT 511, 2) AS L ON L.KamokuCode = K.KamokuCode
- WHERE K.JimushoID = N'0001' AND K.NaibuID = 1;
+SELECT N'0001', 1, 11, 1, L.Renban, 0, N'0', N'P', N'0', N'0', N'0', N'0', N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01'
+  FROM (SELECT 1 AS Renban UNION ALL SELECT 2 UNION ALL SELECT 3 UNION ALL SELECT 4 UNION ALL SELECT 5 UNION ALL SELECT 6 UNION ALL SELECT 7
+        UNION ALL SELECT 8 UNION ALL SELECT 9 UNION ALL SELECT 10 UNION ALL SELECT 11 UNION ALL SELECT 12 UNION ALL SELECT 13 UNION ALL SELECT 14
+        UNION ALL SELECT 15 UNION ALL SELECT 16 UNION ALL SELECT 17 UNION ALL SELECT 18 UNION ALL SELECT 19 UNION ALL SELECT 20 UNION ALL SELECT 21
+        UNION ALL SELECT 22 UNION ALL SELECT 23 UNION ALL SELECT 24 UNION ALL SELECT 25) AS L;
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
-SELECT K.JimushoID, K.NaibuID, 11, 1, L.Renban, N'1', N'0', K.KamokuNaibuID, K.KamokuCode, K.KamokuCodeChar, 1, N'zai01', N'2026-04-01'
-  FROM M_ZaiKanjoKamoku AS K
- INNER JOIN (SELECT 135 AS KamokuCode, 1 AS Renban UNION ALL SELECT 511, 2) AS L ON L.KamokuCode = K.KamokuCode
- WHERE K.JimushoID = N'0001' AND K.NaibuID = 1;
+SELECT N'0001', 1, 11, 1, L.Renban, N'1', L.Kbn, L.ID, L.Code, CAST(L.Code AS nvarchar(20)), 1, N'zai01', N'2026-04-01'
+  FROM (SELECT 1 AS Renban, N'0' AS Kbn, 1 AS ID, 111 AS Code UNION ALL SELECT 2, N'0', 2, 131 UNION ALL SELECT 3, N'0', 3, 135
+        UNION ALL SELECT 4, N'0', 12, 136 UNION ALL SELECT 5, N'0', 21, 141 UNION ALL SELECT 6, N'0', 8, 181 UNION ALL SELECT 7, N'0', 10, 191
+        UNION ALL SELECT 8, N'0', 24, 211 UNION ALL SELECT 9, N'1', 12, 12 UNION ALL SELECT 10, N'0', 4, 311 UNION ALL SELECT 11, N'0', 11, 341
+        UNION ALL SELECT 12, N'0', 13, 351 UNION ALL SELECT 13, N'1', 18, 18 UNION ALL SELECT 14, N'1', 26, 26 UNION ALL SELECT 15, N'1', 19, 19
+        UNION ALL SELECT 16, N'0', 5, 511 UNION ALL SELECT 17, N'0', 6, 611 UNION ALL SELECT 18, N'0', 22, 621 UNION ALL SELECT 19, N'0', 23, 631
+        UNION ALL SELECT 20, N'1', 25, 25 UNION ALL SELECT 21, N'0', 7, 741 UNION ALL SELECT 22, N'1', 27, 27 UNION ALL SELECT 23, N'0', 25, 811
+        UNION ALL SELECT 24, N'1', 28, 28 UNION ALL SELECT 25, N'1', 29, 29) AS L;
 -- the client's ten confirmation marks, unnamed: a new client has them (the mark screen, 003 frmZaiMsKakuninMarkInput
 -- GetData, names the rows it loaded; the journal screens' mark list skips the unnamed ones)
 INSERT INTO M_ZaiKakuninMark (JimushoID, NaibuID, KakuninMarkName, KakuninMarkNaibuID, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'', 1, N'zai01', N'2026-04-01');

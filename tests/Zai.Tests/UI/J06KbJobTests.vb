@@ -256,7 +256,8 @@ Public Class J06KbJobTests
     ''' <summary>
     ''' 06-41 with 月次損益計算表 ticked on 出力様式 (F6, the list's ninth check box, 閉じる): April typed, PDF chosen, F9 prints
     ''' it after the cover with the typed sale (110 thousand yen) on its 売上高 line in April's column (its lines are report
-    ''' 13's). The output style is put back after.
+    ''' 13's), and its profit rows: 売上総利益 (line 16), 営業損益 (48) and 当期純損益 (53), each 110. The output style is put
+    ''' back after.
     ''' </summary>
     <Fact>
     Public Sub MonthlyIncomeStatementTickedOnTheStyleIsPrinted()
@@ -278,12 +279,16 @@ Public Class J06KbJobTests
         Assert.Contains("Form ZaiKbRengetsuSonnekihyoEigyo", result.Text)
         Assert.Matches("KamokuName\(1\):\s+売上高", result.Text)
         Assert.Matches("Kingaku1\(1\):\s+110", result.Text)
+        Assert.Matches("Kingaku1\(16\):\s+110", result.Text)
+        Assert.Matches("Kingaku1\(48\):\s+110", result.Text)
+        Assert.Matches("Kingaku1\(53\):\s+110", result.Text)
     End Sub
 
     ''' <summary>
     ''' 06-41 with 要約5期B/S及びP/L ticked on 出力様式 (F6, the list's eighth check box, 閉じる): April typed, PDF chosen, F9
     ''' prints it after the cover with the typed sale (110 thousand yen) on its 売上高 line in the current period's column (its
-    ''' lines are report 11's). The output style is put back after.
+    ''' lines are report 11's, the trial balance's in its order): the balance sheet's 資産 (line 9, 121 with the tax) and the
+    ''' income statement's 当期純損益 (25, 110) too. The output style is put back after.
     ''' </summary>
     <Fact>
     Public Sub FivePeriodSummaryTickedOnTheStyleIsPrinted()
@@ -303,8 +308,12 @@ Public Class J06KbJobTests
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
         Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
         Assert.Contains("Form ZaiKbYoyakuGokiBSPL", result.Text)
-        Assert.Matches("KamokuName\(2\):\s+売上高", result.Text)
-        Assert.Matches("Kingaku5\(2\):\s+110", result.Text)
+        Assert.Matches("KamokuName\(16\):\s+売上高", result.Text)
+        Assert.Matches("Kingaku5\(16\):\s+110", result.Text)
+        Assert.Matches("KamokuName\(9\):\s+資産", result.Text)
+        Assert.Matches("Kingaku5\(9\):\s+121", result.Text)
+        Assert.Matches("KamokuName\(25\):\s+当期純損益", result.Text)
+        Assert.Matches("Kingaku5\(25\):\s+110", result.Text)
     End Sub
 
     ''' <summary>
