@@ -14,7 +14,9 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' 仮払消費税 (191, a consumption-tax element account) against 現金 the balance sheet prints that balance too; with one of
 ''' 現金 against 買掛金 (a liability, so the two-column sheet pads its shorter side with copies of its blank line) it prints
 ''' the liability too, and the sheet's totals balance: 資産 126,000 against 負債純資産 126,000, 純資産 the year's profit
-''' of 110,000.
+''' of 110,000. F9 asks no 株主資本等変動計算書の金額が貸借対照表と一致しません for these vouchers alone: the equity statement
+''' quotes the year's net income (its line 当期純利益) and 繰越利益剰余金 at the year's end, 純資産合計 110,000; page 4
+''' (役員等) prints its texts and the client's name.
 ''' </summary>
 <Collection("Database")>
 Public Class M2KsKessanshoJobTests
@@ -61,10 +63,12 @@ Public Class M2KsKessanshoJobTests
             Finally
                 J02GtOutputJobTests.DeleteVoucher(con)
                 J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (99931, 99932)")
+                ClearEquityAmounts(con)
             End Try
         End Using
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
         Assert.DoesNotContain(job.Messages, Function(m) m.Contains("エラー"))
+        Assert.DoesNotContain(job.Messages, Function(m) m.Contains("一致しません"))
         Assert.True(output, "F9 opened no output dialog")
         Assert.Equal("決算書を出力します。出力する帳表、出力の種類、金額単位を選んでください。", guide)
         Assert.True(closed, "F12 left the screen open")
@@ -86,6 +90,16 @@ Public Class M2KsKessanshoJobTests
         ' The income statement's profit lines.
         Assert.Matches(New Regex(" KamokuNameL1: 営\s+業\s+損\s+益\r?\n(?:.*\r?\n)*?.* KingakuL: 110,000\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" KamokuNameL1: 当\s+期\s+純\s+損\s+益\r?\n(?:.*\r?\n)*?.* KingakuL: 110,000\r?$", RegexOptions.Multiline), text)
+        ' The equity statement: the year's net income and the closing balance, each in 純資産合計.
+        Assert.Matches(New Regex(" KamokuNameS: 当期純利益\r?\n(?:.*\r?\n)*?.* JunShisanGokei: 110,000\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" KamokuNameL: 当期末残高\r?\n(?:.*\r?\n)*?.* JunShisanGokei: 110,000\r?$", RegexOptions.Multiline), text)
+        ' Page 4 (役員等).
+        Assert.Matches(New Regex(" YakuinText1: 以上の通り提出します\r?\n(?:.*\r?\n)*?.* KomonsakiName: サンプル商事株式会社\r?$", RegexOptions.Multiline), text)
+    End Sub
+
+    ''' <summary>Puts the client's equity lines back as seeded (names of lines 1, 2, 15, 22, 23, no amounts).</summary>
+    Friend Shared Sub ClearEquityAmounts(ByVal con As SqlConnection)
+        J02GtOutputJobTests.Exec(con, "UPDATE M_ZaiKessanshoKabunushi SET Shihonkin = NULL, ShihonJunbikin = NULL, SonotaShihonjoyokin = NULL, ShihonjoyokinGokei = NULL, RiekiJunbikin = NULL, Tsumitatekin1 = NULL, Tsumitatekin2 = NULL, KurinobeRiekiJoyokin = NULL, RiekiJoyokinGokei = NULL, JikoKabusiki = NULL, KabunushiShihonGokei = NULL, SonotaYukashokenHyokasagakukin = NULL, KurinobeHedgeSonneki = NULL, HyokaKansanSagakutoGokei = NULL, ShinkabuYoyakuken = NULL, JunShisanGokei = NULL, LineItemName = CASE WHEN Renban IN (1, 2, 15, 22, 23) THEN LineItemName END WHERE JimushoID = '0001' AND NaibuID = 1")
     End Sub
 
     ''' <summary>
@@ -122,8 +136,9 @@ Public Class M2KsKessanshoJobTests
 
     ''' <summary>
     ''' With the client's equity-statement choice 0 (株主資本等変動計算書, as 01-31 saves it), 09-31's tree offers the page
-    ''' 株主資本等変動計算書の作成: its grid shows the statement's columns and lines; 1,000,000 typed as 資本金 of 当期首残高 and
-    ''' of 当期末残高, F9 (出力指示) with the statement to be output prints it with that amount.
+    ''' 株主資本等変動計算書の作成: its grid shows the statement's columns and lines; F6 列名変更 names the first reserve 積立金;
+    ''' 1,000,000 typed as 資本金 of 当期首残高 and of 当期末残高, F9 (出力指示) with the statement to be output prints it with
+    ''' that amount and the reserve's name.
     ''' </summary>
     <Fact>
     Public Sub EquityStatementPageTakesAnAmountAndF9PrintsIt()
@@ -135,6 +150,11 @@ Public Class M2KsKessanshoJobTests
         Dim job As New BMenuJob(Function(f)
                                     If f.Name = "frmZaiKsInputShiji" Then
                                         DirectCast(f.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 3
+                                        DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
+                                        Return True
+                                    End If
+                                    If f.Name = "frmZaiKsRetsumeiChange" Then
+                                        f.Controls.Find("txtAfterCoulmn0", True).Single().Text = "積立金"
                                         DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
                                         Return True
                                     End If
@@ -153,6 +173,7 @@ Public Class M2KsKessanshoJobTests
                                                                                 Dim tree As TreeView = DirectCast(screen.Controls.Find("treBase", True).Single(), TreeView)
                                                                                 tree.SelectedNode = tree.Nodes.Find("kabunushi", True).Single()
                                                                                 Application.DoEvents()
+                                                                                BMenuJob.Press(screen, 6)
                                                                                 Dim sheet As Jalnorex.Ixvorio.Framework.UI.JalnorexSheetEx = DirectCast(screen.Controls.Find("shtKessanshoKabunushi", True).Single(), Jalnorex.Ixvorio.Framework.UI.JalnorexSheetEx)
                                                                                 Dim view As DataGridView = sheet.Controls.OfType(Of DataGridView)().Single()
                                                                                 headers = String.Join("|", view.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText))
@@ -169,11 +190,13 @@ Public Class M2KsKessanshoJobTests
         Finally
             Using con As SqlConnection = Connection.Create("Pap05DB")
                 con.Open()
-                J02GtOutputJobTests.Exec(con, "UPDATE M_ZaiKessanshoKabunushi SET Shihonkin = NULL, ShihonJunbikin = NULL, SonotaShihonjoyokin = NULL, ShihonjoyokinGokei = NULL, RiekiJunbikin = NULL, Tsumitatekin1 = NULL, Tsumitatekin2 = NULL, KurinobeRiekiJoyokin = NULL, RiekiJoyokinGokei = NULL, JikoKabusiki = NULL, KabunushiShihonGokei = NULL, SonotaYukashokenHyokasagakukin = NULL, KurinobeHedgeSonneki = NULL, HyokaKansanSagakutoGokei = NULL, ShinkabuYoyakuken = NULL, JunShisanGokei = NULL, LineItemName = CASE WHEN Renban IN (1, 2, 22, 23) THEN LineItemName END WHERE JimushoID = '0001' AND NaibuID = 1")
+                ClearEquityAmounts(con)
+                J02GtOutputJobTests.Exec(con, "UPDATE M_ZaiKessansho SET KabunushiShihonRowName1 = NULL WHERE JimushoID = '0001' AND NaibuID = 1")
             End Using
         End Try
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
         Assert.DoesNotContain(job.Messages, Function(m) m.Contains("エラー"))
+        Assert.Contains("積立金", headers)
         Assert.Contains("資本金", headers)
         Assert.Contains("その他資本剰余金", headers)
         Assert.Contains("純資産合計", headers)
@@ -183,6 +206,7 @@ Public Class M2KsKessanshoJobTests
         Dim text As String = File.ReadAllText(printed(0))
         Assert.Matches(New Regex(" KamokuNameL: 当期首残高\r?\n(?:.*\r?\n)*?.* Shihonkin: 1,000,000\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" KamokuNameL: 当期末残高\r?\n(?:.*\r?\n)*?.* Shihonkin: 1,000,000\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" RowName1: 積立金\r?$", RegexOptions.Multiline), text)
     End Sub
 
 End Class
