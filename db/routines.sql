@@ -1870,14 +1870,42 @@ RETURN (
 GO
 
 
+-- UF_ZaiFw2GetBumonNyuryokuMeisai (helper of the department balance functions): the amounts typed on 05-37 部門別残高登録
+-- (060 frmZaiBmZandakaInput, M_ZaiBumonKamokuZandaka of the year KiKbn) for the months the journal does not give, in the
+-- columns of UF_ZaiFwGetShiwakeTsukiMeisai: the settlement month 13, which the screen always leaves open, and in the
+-- current year the months before the journal's start month (the first month open for entry, UF_ZaiFwGetTsukiInfo
+-- ShiwakeInputUmu), which it leaves open while it locks the others as the vouchers' months. Each month gives a line
+-- KessanNashi 1 of its ...KessanNashi amounts and a line KessanNashi 0 of the rest of its plain amounts.
+CREATE FUNCTION UF_ZaiFw2GetBumonNyuryokuMeisai (@JimushoID nvarchar(20), @NaibuID int, @KiKbn int)
+RETURNS TABLE
+AS
+RETURN (
+    SELECT U.KamokuNaibuID, CAST(NULL AS int) AS HojoNaibuID, U.BumonNaibuID, U.Tsukisu, N.KessanNashi,
+           CASE WHEN N.KessanNashi = 1 THEN ISNULL(U.KariN, 0) ELSE ISNULL(U.Kari, 0) - ISNULL(U.KariN, 0) END AS Kari,
+           CASE WHEN N.KessanNashi = 1 THEN ISNULL(U.KashiN, 0) ELSE ISNULL(U.Kashi, 0) - ISNULL(U.KashiN, 0) END AS Kashi
+      FROM (SELECT Z.KamokuNaibuID, Z.BumonNaibuID, M.Tsukisu,
+                   CASE M.Tsukisu WHEN 1 THEN Z.KarikataHasseiGaku1 WHEN 2 THEN Z.KarikataHasseiGaku2 WHEN 3 THEN Z.KarikataHasseiGaku3 WHEN 4 THEN Z.KarikataHasseiGaku4 WHEN 5 THEN Z.KarikataHasseiGaku5 WHEN 6 THEN Z.KarikataHasseiGaku6 WHEN 7 THEN Z.KarikataHasseiGaku7 WHEN 8 THEN Z.KarikataHasseiGaku8 WHEN 9 THEN Z.KarikataHasseiGaku9 WHEN 10 THEN Z.KarikataHasseiGaku10 WHEN 11 THEN Z.KarikataHasseiGaku11 WHEN 12 THEN Z.KarikataHasseiGaku12 WHEN 13 THEN Z.KarikataHasseiGaku13 END AS Kari,
+                   CASE M.Tsukisu WHEN 1 THEN Z.KarikataHasseiGaku1KessanNashi WHEN 2 THEN Z.KarikataHasseiGaku2KessanNashi WHEN 3 THEN Z.KarikataHasseiGaku3KessanNashi WHEN 4 THEN Z.KarikataHasseiGaku4KessanNashi WHEN 5 THEN Z.KarikataHasseiGaku5KessanNashi WHEN 6 THEN Z.KarikataHasseiGaku6KessanNashi WHEN 7 THEN Z.KarikataHasseiGaku7KessanNashi WHEN 8 THEN Z.KarikataHasseiGaku8KessanNashi WHEN 9 THEN Z.KarikataHasseiGaku9KessanNashi WHEN 10 THEN Z.KarikataHasseiGaku10KessanNashi WHEN 11 THEN Z.KarikataHasseiGaku11KessanNashi WHEN 12 THEN Z.KarikataHasseiGaku12KessanNashi WHEN 13 THEN Z.KarikataHasseiGaku13KessanNashi END AS KariN,
+                   CASE M.Tsukisu WHEN 1 THEN Z.KashikataHasseiGaku1 WHEN 2 THEN Z.KashikataHasseiGaku2 WHEN 3 THEN Z.KashikataHasseiGaku3 WHEN 4 THEN Z.KashikataHasseiGaku4 WHEN 5 THEN Z.KashikataHasseiGaku5 WHEN 6 THEN Z.KashikataHasseiGaku6 WHEN 7 THEN Z.KashikataHasseiGaku7 WHEN 8 THEN Z.KashikataHasseiGaku8 WHEN 9 THEN Z.KashikataHasseiGaku9 WHEN 10 THEN Z.KashikataHasseiGaku10 WHEN 11 THEN Z.KashikataHasseiGaku11 WHEN 12 THEN Z.KashikataHasseiGaku12 WHEN 13 THEN Z.KashikataHasseiGaku13 END AS Kashi,
+                   CASE M.Tsukisu WHEN 1 THEN Z.KashikataHasseiGaku1KessanNashi WHEN 2 THEN Z.KashikataHasseiGaku2KessanNashi WHEN 3 THEN Z.KashikataHasseiGaku3KessanNashi WHEN 4 THEN Z.KashikataHasseiGaku4KessanNashi WHEN 5 THEN Z.KashikataHasseiGaku5KessanNashi WHEN 6 THEN Z.KashikataHasseiGaku6KessanNashi WHEN 7 THEN Z.KashikataHasseiGaku7KessanNashi WHEN 8 THEN Z.KashikataHasseiGaku8KessanNashi WHEN 9 THEN Z.KashikataHasseiGaku9KessanNashi WHEN 10 THEN Z.KashikataHasseiGaku10KessanNashi WHEN 11 THEN Z.KashikataHasseiGaku11KessanNashi WHEN 12 THEN Z.KashikataHasseiGaku12KessanNashi WHEN 13 THEN Z.KashikataHasseiGaku13KessanNashi END AS KashiN
+              FROM M_ZaiBumonKamokuZandaka AS Z
+             CROSS JOIN (SELECT 1 AS Tsukisu UNION ALL SELECT 2 UNION ALL SELECT 3 UNION ALL SELECT 4 UNION ALL SELECT 5 UNION ALL SELECT 6 UNION ALL SELECT 7 UNION ALL SELECT 8 UNION ALL SELECT 9 UNION ALL SELECT 10 UNION ALL SELECT 11 UNION ALL SELECT 12 UNION ALL SELECT 13) AS M
+             WHERE Z.JimushoID = @JimushoID AND Z.NaibuID = @NaibuID AND Z.KiKbn = CAST(@KiKbn AS nvarchar(2))
+               AND (M.Tsukisu = 13 OR (@KiKbn = 1 AND M.Tsukisu < ISNULL((SELECT MIN(T.Tsukisu) FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, 1) AS T
+                                                                          WHERE T.KiKbn = 1 AND T.ShiwakeInputUmu = 1), 1)))) AS U
+     CROSS JOIN (SELECT 1 AS KessanNashi UNION ALL SELECT 0) AS N
+)
+GO
+
 -- UF_ZaiFw2GetBumonHaifuCalc: the common-cost allocation of the year KiKbn, in the columns of C_ZaiBumonKyotsuhiHaifu (plus
 -- KamokuKbn '0'): one row per common-cost department (M_CmmZaiKomonsakiBumonInfo.KyotsuhiBumon 1), receiving department and
 -- account of its allocation rates (M_ZaiBumonHaifuritsu: BumonNaibuID the common-cost department, HaihusakiBumonNaibuID the
 -- receiving one, Haifuritsu a fraction, 1 for 100 %: 087 ZaiBmHaifugakuOutputCreateLogic prints it x 100), and one per
 -- common-cost department itself and account (its own figures, the first column and the rates' base of 087's statement;
 -- nothing allocated to it). For each month 1-13: the receiving department's own debit and credit totals of the
--- account (UF_ZaiFwGetShiwakeTsukiMeisai), its change (HasseiGaku: debit - credit for a debit account, credit - debit for a
--- credit account) and balance from month 1 (Zandaka, from 0), the allocated part of the common-cost department's change
+-- account (UF_ZaiFwGetShiwakeTsukiMeisai, and the amounts typed on 05-37, UF_ZaiFw2GetBumonNyuryokuMeisai), its change
+-- (HasseiGaku: debit - credit for a debit account, credit - debit for a credit account) and balance from month 1 (Zandaka,
+-- from 0), the allocated part of the common-cost department's change
 -- of the account (HaifuHasseiGaku, the change x Haifuritsu, rounded) and the allocations summed from month 1
 -- (HaifuRuikeiGaku). The ...KessanNashi columns leave out the settlement vouchers; the others hold them when
 -- @KessanShiwake is 'True' or '1'. Allocation bases other than the set rates (M_ZaiHaifuKijun codes 2-8) have no rate
@@ -2164,7 +2192,8 @@ RETURN (
                                                            AND KB.BumonNaibuID = R.BumonNaibuID AND KB.KyotsuhiBumon = 1
                       JOIN M_ZaiKanjoKamoku AS K0 ON K0.JimushoID = R.JimushoID AND K0.NaibuID = R.NaibuID AND K0.KamokuNaibuID = R.KamokuNaibuID
                      WHERE R.JimushoID = @JimushoID AND R.NaibuID = @NaibuID) AS P
-              LEFT JOIN UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, @KiKbn) AS L
+              LEFT JOIN (SELECT * FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, @KiKbn)
+                         UNION ALL SELECT * FROM UF_ZaiFw2GetBumonNyuryokuMeisai(@JimushoID, @NaibuID, @KiKbn)) AS L
                 ON L.KamokuNaibuID = P.KamokuNaibuID AND (L.BumonNaibuID = P.BumonNaibuID OR L.BumonNaibuID = P.KyotsuhiBumonNaibuID)
              GROUP BY P.KyotsuhiBumonNaibuID, P.BumonNaibuID, P.KamokuNaibuID, P.Ritsu, P.Sign) AS S
       JOIN M_CmmZaiKomonsakiBumonInfo AS B ON B.JimushoID = @JimushoID AND B.NaibuID = @NaibuID AND B.BumonNaibuID = S.BumonNaibuID
@@ -2443,7 +2472,8 @@ GO
 -- UF_ZaiFw2GetGokeiBumonZandaka: the department balances of the year KiKbn, in the columns of C_ZaiBumonGokeiZandaka: one row
 -- per department of the client (M_CmmZaiKomonsakiBumonInfo) and account in use (KamokuKbn '0'), and per department and total
 -- account (M_ZaiGokeiKamoku, KamokuKbn '1', summing the accounts that total into it directly or through total accounts under
--- it). For each month 1-13: the department's debit and credit totals (UF_ZaiFwGetShiwakeTsukiMeisai), the change
+-- it). For each month 1-13: the department's debit and credit totals (UF_ZaiFwGetShiwakeTsukiMeisai, and the amounts
+-- typed on 05-37, UF_ZaiFw2GetBumonNyuryokuMeisai), the change
 -- (HasseiGaku: debit - credit for a debit account, credit - debit for a credit account, by the total account's side for a
 -- total) and the balance from month 1 (Zandaka, from 0: no table keeps a department's opening balance); when @HaifuFlg is
 -- '1', the common-cost allocations the department receives (UF_ZaiFw2GetBumonHaifuCalc, HaifuHasseiGaku) and their sum from
@@ -2476,7 +2506,8 @@ RETURN (
                ISNULL(MAX(H.HN1), 0), ISNULL(MAX(H.HN2), 0), ISNULL(MAX(H.HN3), 0), ISNULL(MAX(H.HN4), 0), ISNULL(MAX(H.HN5), 0), ISNULL(MAX(H.HN6), 0), ISNULL(MAX(H.HN7), 0), ISNULL(MAX(H.HN8), 0), ISNULL(MAX(H.HN9), 0), ISNULL(MAX(H.HN10), 0), ISNULL(MAX(H.HN11), 0), ISNULL(MAX(H.HN12), 0), ISNULL(MAX(H.HN13), 0), ISNULL(MAX(H.HF1), 0), ISNULL(MAX(H.HF2), 0), ISNULL(MAX(H.HF3), 0), ISNULL(MAX(H.HF4), 0), ISNULL(MAX(H.HF5), 0), ISNULL(MAX(H.HF6), 0), ISNULL(MAX(H.HF7), 0), ISNULL(MAX(H.HF8), 0), ISNULL(MAX(H.HF9), 0), ISNULL(MAX(H.HF10), 0), ISNULL(MAX(H.HF11), 0), ISNULL(MAX(H.HF12), 0), ISNULL(MAX(H.HF13), 0)
           FROM M_CmmZaiKomonsakiBumonInfo AS B
          CROSS JOIN M_ZaiKanjoKamoku AS K
-          LEFT JOIN UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, @KiKbn) AS L ON L.BumonNaibuID = B.BumonNaibuID AND L.KamokuNaibuID = K.KamokuNaibuID
+          LEFT JOIN (SELECT * FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, @KiKbn)
+                     UNION ALL SELECT * FROM UF_ZaiFw2GetBumonNyuryokuMeisai(@JimushoID, @NaibuID, @KiKbn)) AS L ON L.BumonNaibuID = B.BumonNaibuID AND L.KamokuNaibuID = K.KamokuNaibuID
           LEFT JOIN Haifu AS H ON H.BumonNaibuID = B.BumonNaibuID AND H.KamokuNaibuID = K.KamokuNaibuID
          WHERE B.JimushoID = @JimushoID AND B.NaibuID = @NaibuID AND K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID AND K.ShiyoKbn = '1'
          GROUP BY B.BumonNaibuID, K.KamokuNaibuID, K.ShukeisakiNaibuID
@@ -2745,7 +2776,9 @@ GO
 -- the year after it ('0'): the monthly debit and credit totals (months 1-13, with and without the settlement vouchers) of
 -- every account (M_ZaiKamokuZandaka) and sub-account (M_ZaiHojoZandaka), keeping their opening balances (KishuZandaka), and
 -- of every department and account (M_ZaiBumonKamokuZandaka) and department, account and sub-account
--- (M_ZaiBumonHojoKamokuZandaka) the journal names, as UF_ZaiFwGetShiwakeTsukiMeisai sorts the vouchers into months; with
+-- (M_ZaiBumonHojoKamokuZandaka) the journal names, as UF_ZaiFwGetShiwakeTsukiMeisai sorts the vouchers into months (a
+-- department's months that 05-37 lets its user type, UF_ZaiFw2GetBumonNyuryokuMeisai, keep the typed amounts: the
+-- settlement month's vouchers count in the outputs from the journal itself); with
 -- @ModeFlg 1 (054 ZaiFwPjGenkaCalcLogic's project calculation, 007 ZaiFwPjCalcDac.ProjectCalc) also the monthly totals of
 -- each project (KyotsuhiBumon 5) and indirect-cost (6) department and account, one row per month (M_ZaiProjectKamokuZandaka,
 -- month 0, the opening row, kept), and the allocation of each indirect-cost department's change of the month to the
@@ -2905,6 +2938,12 @@ SELECT @JimushoID, @NaibuID, H.KamokuNaibuID, H.HojoNaibuID, Y.KiKbn,
  WHERE H.JimushoID = @JimushoID AND H.NaibuID = @NaibuID
  GROUP BY H.KamokuNaibuID, H.HojoNaibuID, Y.KiKbn, P.KishuZandaka;
 DROP TABLE #HojoKishu;
+SELECT * INTO #BumonNyuryoku
+  FROM (SELECT 1 AS KiKbnN, N1.KamokuNaibuID, N1.HojoNaibuID, N1.BumonNaibuID, N1.Tsukisu, N1.KessanNashi, N1.Kari, N1.Kashi
+          FROM UF_ZaiFw2GetBumonNyuryokuMeisai(@JimushoID, @NaibuID, 1) AS N1
+        UNION ALL
+        SELECT 0, N0.KamokuNaibuID, N0.HojoNaibuID, N0.BumonNaibuID, N0.Tsukisu, N0.KessanNashi, N0.Kari, N0.Kashi
+          FROM UF_ZaiFw2GetBumonNyuryokuMeisai(@JimushoID, @NaibuID, 0) AS N0) AS N;
 DELETE FROM M_ZaiBumonKamokuZandaka WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND KiKbn IN ('0', '1');
 INSERT INTO M_ZaiBumonKamokuZandaka (JimushoID, NaibuID, BumonNaibuID, KamokuNaibuID, KiKbn, KarikataHasseiGaku1KessanNashi, KashikataHasseiGaku1KessanNashi, KarikataHasseiGaku1, KashikataHasseiGaku1, KarikataHasseiGaku2KessanNashi, KashikataHasseiGaku2KessanNashi, KarikataHasseiGaku2, KashikataHasseiGaku2, KarikataHasseiGaku3KessanNashi, KashikataHasseiGaku3KessanNashi, KarikataHasseiGaku3, KashikataHasseiGaku3, KarikataHasseiGaku4KessanNashi, KashikataHasseiGaku4KessanNashi, KarikataHasseiGaku4, KashikataHasseiGaku4, KarikataHasseiGaku5KessanNashi, KashikataHasseiGaku5KessanNashi, KarikataHasseiGaku5, KashikataHasseiGaku5, KarikataHasseiGaku6KessanNashi, KashikataHasseiGaku6KessanNashi, KarikataHasseiGaku6, KashikataHasseiGaku6, KarikataHasseiGaku7KessanNashi, KashikataHasseiGaku7KessanNashi, KarikataHasseiGaku7, KashikataHasseiGaku7, KarikataHasseiGaku8KessanNashi, KashikataHasseiGaku8KessanNashi, KarikataHasseiGaku8, KashikataHasseiGaku8, KarikataHasseiGaku9KessanNashi, KashikataHasseiGaku9KessanNashi, KarikataHasseiGaku9, KashikataHasseiGaku9, KarikataHasseiGaku10KessanNashi, KashikataHasseiGaku10KessanNashi, KarikataHasseiGaku10, KashikataHasseiGaku10, KarikataHasseiGaku11KessanNashi, KashikataHasseiGaku11KessanNashi, KarikataHasseiGaku11, KashikataHasseiGaku11, KarikataHasseiGaku12KessanNashi, KashikataHasseiGaku12KessanNashi, KarikataHasseiGaku12, KashikataHasseiGaku12, KarikataHasseiGaku13KessanNashi, KashikataHasseiGaku13KessanNashi, KarikataHasseiGaku13, KashikataHasseiGaku13, LastUpdateUserID, LastUpdateTime)
 SELECT @JimushoID, @NaibuID, L.BumonNaibuID, L.KamokuNaibuID, CAST(L.KiKbnN AS nvarchar(2)),
@@ -2961,13 +3000,19 @@ SELECT @JimushoID, @NaibuID, L.BumonNaibuID, L.KamokuNaibuID, CAST(L.KiKbnN AS n
            ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND 1 = 1 THEN L.Kari END), 0),
            ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND 1 = 1 THEN L.Kashi END), 0),
        @UpdateUserID, GETDATE()
-  FROM (SELECT 1 AS KiKbnN, L1.KamokuNaibuID, L1.HojoNaibuID, L1.BumonNaibuID, L1.Tsukisu, L1.KessanNashi, L1.Kari, L1.Kashi
+  FROM (SELECT 1 AS KiKbnN, L1.KamokuNaibuID, L1.HojoNaibuID, L1.BumonNaibuID, L1.Tsukisu, L1.KessanNashi,
+                       CASE WHEN L1.Tsukisu = 13 THEN 0 ELSE L1.Kari END AS Kari, CASE WHEN L1.Tsukisu = 13 THEN 0 ELSE L1.Kashi END AS Kashi
                   FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, 1) AS L1
                 UNION ALL
-                SELECT 0, L0.KamokuNaibuID, L0.HojoNaibuID, L0.BumonNaibuID, L0.Tsukisu, L0.KessanNashi, L0.Kari, L0.Kashi
-                  FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, 0) AS L0) AS L
+                SELECT 0, L0.KamokuNaibuID, L0.HojoNaibuID, L0.BumonNaibuID, L0.Tsukisu, L0.KessanNashi,
+                       CASE WHEN L0.Tsukisu = 13 THEN 0 ELSE L0.Kari END, CASE WHEN L0.Tsukisu = 13 THEN 0 ELSE L0.Kashi END
+                  FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, 0) AS L0
+                UNION ALL
+                SELECT N.KiKbnN, N.KamokuNaibuID, N.HojoNaibuID, N.BumonNaibuID, N.Tsukisu, N.KessanNashi, N.Kari, N.Kashi
+                  FROM #BumonNyuryoku AS N) AS L
  WHERE L.BumonNaibuID IS NOT NULL AND L.BumonNaibuID <> 0
  GROUP BY L.BumonNaibuID, L.KamokuNaibuID, L.KiKbnN;
+DROP TABLE #BumonNyuryoku;
 DELETE FROM M_ZaiBumonHojoKamokuZandaka WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND KiKbn IN ('0', '1');
 INSERT INTO M_ZaiBumonHojoKamokuZandaka (JimushoID, NaibuID, BumonNaibuID, KamokuNaibuID, HojoNaibuID, KiKbn, KarikataHasseiGaku1KessanNashi, KashikataHasseiGaku1KessanNashi, KarikataHasseiGaku1, KashikataHasseiGaku1, KarikataHasseiGaku2KessanNashi, KashikataHasseiGaku2KessanNashi, KarikataHasseiGaku2, KashikataHasseiGaku2, KarikataHasseiGaku3KessanNashi, KashikataHasseiGaku3KessanNashi, KarikataHasseiGaku3, KashikataHasseiGaku3, KarikataHasseiGaku4KessanNashi, KashikataHasseiGaku4KessanNashi, KarikataHasseiGaku4, KashikataHasseiGaku4, KarikataHasseiGaku5KessanNashi, KashikataHasseiGaku5KessanNashi, KarikataHasseiGaku5, KashikataHasseiGaku5, KarikataHasseiGaku6KessanNashi, KashikataHasseiGaku6KessanNashi, KarikataHasseiGaku6, KashikataHasseiGaku6, KarikataHasseiGaku7KessanNashi, KashikataHasseiGaku7KessanNashi, KarikataHasseiGaku7, KashikataHasseiGaku7, KarikataHasseiGaku8KessanNashi, KashikataHasseiGaku8KessanNashi, KarikataHasseiGaku8, KashikataHasseiGaku8, KarikataHasseiGaku9KessanNashi, KashikataHasseiGaku9KessanNashi, KarikataHasseiGaku9, KashikataHasseiGaku9, KarikataHasseiGaku10KessanNashi, KashikataHasseiGaku10KessanNashi, KarikataHasseiGaku10, KashikataHasseiGaku10, KarikataHasseiGaku11KessanNashi, KashikataHasseiGaku11KessanNashi, KarikataHasseiGaku11, KashikataHasseiGaku11, KarikataHasseiGaku12KessanNashi, KashikataHasseiGaku12KessanNashi, KarikataHasseiGaku12, KashikataHasseiGaku12, KarikataHasseiGaku13KessanNashi, KashikataHasseiGaku13KessanNashi, KarikataHasseiGaku13, KashikataHasseiGaku13, LastUpdateUserID, LastUpdateTime)
 SELECT @JimushoID, @NaibuID, L.BumonNaibuID, L.KamokuNaibuID, L.HojoNaibuID, CAST(L.KiKbnN AS nvarchar(2)),
@@ -3302,8 +3347,10 @@ GO
 -- frmZaiSwShiwakeInputBase.8.vb reads the three). The client's last processed month (M_ZaiBasicInfo.SaishuShoriTsukiToki,
 -- SaishuShoriTsukiYokuki, which the menu, the month dialogs and 02-38's upper bound read) becomes the month of its latest
 -- voucher, as 031 ZaiTransferLogic records it at the year's transfer: that month of the year, or 13 and the month of the
--- next year for a voucher after the year's end (019 frmZaiSpTsukiShitei reads 13 with a next-year month so). @HojinKojinKbn
--- and @ProcessKbn are taken and not used.
+-- next year for a voucher after the year's end (019 frmZaiSpTsukiShitei reads 13 with a next-year month so). The stored
+-- balances are then recalculated from the journal (UP_ZaiFw2ZandakaCalc): the department balances
+-- (M_ZaiBumonKamokuZandaka), which 05-37 shows and 05-54 looks for, are kept from the vouchers as they are saved.
+-- @ProcessKbn is taken and not used.
 CREATE PROCEDURE UP_ZaiSwShiwakeWriteKariDBToHonDB
     @JimushoID nvarchar(20),
     @NaibuID int,
@@ -3349,6 +3396,9 @@ UPDATE M_ZaiBasicInfo
                                            AND (SELECT MAX(CAST(D.DenpyoDate AS datetime)) FROM M_ZaiShiwakeDenpyo AS D
                                                  WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0) BETWEEN T.KikanFrom AND T.KikanTo), 0)
  WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID;
+EXEC UP_ZaiFw2ZandakaCalc @JimushoID = @JimushoID, @NaibuID = @NaibuID, @TokiCalcStartTsukisu = 1, @TokiCalcEndTsukisu = 13,
+     @YokukiCalcStartTsukisu = 1, @YokukiCalcEndTsukisu = 3, @TokiBumonStartTsukisu = 1, @YokukiBumonStartTsukisu = 1,
+     @HojinKojinKbn = @HojinKojinKbn, @UpdateUserID = @UpdateUserID;
 SELECT @JimushoID AS JimushoID, @NaibuID AS NaibuID, R.SerialNumber FROM #Restore AS R ORDER BY R.SerialNumber;
 DROP TABLE #Restore;
 GO

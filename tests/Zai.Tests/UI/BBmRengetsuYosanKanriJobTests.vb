@@ -59,10 +59,11 @@ Public Class BBmRengetsuYosanKanriJobTests
     End Sub
 
     ''' <summary>
-    ''' 05-54 配賦額計算書 (mnuBmHaifugakuOutput): a common-cost department (S1) that allocates to a department (A1) as
+    ''' 05-54 配賦額計算書 (mnuBmHaifugakuOutput): a common-cost department (961) that allocates to a department (962) as
     ''' 05-31/05-32 store them, 支払手数料 allocated by basis 1 (配賦率指定) at 100 % as 05-35 stores it (a fraction, 1), and an
-    ''' April voucher of 20,000 on S1 (its balances recalculated as saving a voucher does). April typed, PDF chosen, F9 prints
-    ''' 支払手数料 with S1's own 20,000 and the 20,000 allocated to A1, each at 100 %.
+    ''' April voucher of 20,000 on 961 typed on 02-31 and saved as the screen closes (no balance typed on 05-37: the save keeps
+    ''' the department balances, which 05-54 looks for, from the vouchers). April typed, PDF chosen, F9 prints 支払手数料 with
+    ''' 961's own 20,000 and the 20,000 allocated to 962, each at 100 %.
     ''' </summary>
     <Fact>
     Public Sub AllocationStatementPrintsTheCommonCostAndItsAllocation()
@@ -71,16 +72,19 @@ Public Class BBmRengetsuYosanKanriJobTests
         ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}},
             Sub()
                 Try
-                    Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 99611, 'S1', N'共通部門', '', '1', '0', '0', '0', 1)")
-                    Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 99612, 'A1', N'営業部門', '', '0', '0', '0', '0', 2)")
-                    Db.Exec("INSERT INTO M_ZaiBumonHaifuShukei (JimushoID, NaibuID, BumonNaibuID, HaihusakiBumonNaibuID, BumonCode, KyotsuhiBumon) VALUES ('0001', 1, 99611, 99612, 'S1', '1')")
+                    Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 99611, '961', N'共通部門', '', '1', '0', '0', '0', 1)")
+                    Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 99612, '962', N'営業部門', '', '0', '0', '0', '0', 2)")
+                    Db.Exec("INSERT INTO M_ZaiBumonHaifuShukei (JimushoID, NaibuID, BumonNaibuID, HaihusakiBumonNaibuID, BumonCode, KyotsuhiBumon) VALUES ('0001', 1, 99611, 99612, '961', '1')")
                     Db.Exec("INSERT INTO M_ZaiHaifuKijun (JimushoID, NaibuID, BumonNaibuID, KamokuNaibuID, HaifuKijunCode) VALUES ('0001', 1, 99611, 7, '1')")
                     Db.Exec("INSERT INTO M_ZaiBumonHaifuritsu (JimushoID, NaibuID, BumonNaibuID, KamokuNaibuID, HaihusakiBumonNaibuID, Haifuritsu) VALUES ('0001', 1, 99611, 7, 99612, 1)")
-                    Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 99611, 0, '0', @p0, 7, 99611, 20000, 1, 20000, 20000)", New Date(2026, 4, 12))
-                    Dim user As New Jalnorex.Ixvorio.Framework.Data.UserContextData() With {.JimushoID = "0001", .SubSystemID = "Zai"}
-                    user.User.UserID = "zai01"
-                    user.Komonsaki.NaibuID = 1
-                    Call New Jalnorex.Ixvorio.Zai.Fw2.DataAccess.ZaiFw2ZandakaCalcLogicDac().ZandakaCalc(user, 1, 13, 0, 0, 1, 0)
+                    ' 02-31 on April: No. 96, 4/12, 支払手数料 on department 961 to 現金, 20,000; 確認 (F10), then 終了 (F12) saves it.
+                    job.Run("mnuSwShiwakeInput", Sub(screen)
+                                                     Dim selector = screen.Controls.Find("GetsujiSelector1", True).Single()
+                                                     If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then J02SwJobTests.ClickMonth(screen.Controls.Find("Button1", True).Single())
+                                                     J02SwJobTests.Keyboard(screen, "96~4~12~741~961~111~20000~")
+                                                     BMenuJob.Press(screen, 10)
+                                                     BMenuJob.Press(screen, 12)
+                                                 End Sub)
                     reports = Printed.Reports("ZaiBmHaifugakuOutputEditControl", Sub() job.Run("mnuBmHaifugakuOutput", Sub(screen)
                                                         DirectCast(screen.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
                                                         DirectCast(screen.Controls.Find("uclToOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
@@ -88,7 +92,8 @@ Public Class BBmRengetsuYosanKanriJobTests
                                                         BMenuJob.Press(screen, 9)
                                                     End Sub))
                 Finally
-                    Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99611")
+                    Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND KariBumonNaibuID = 99611")
+                    Db.Exec("DELETE FROM T_ZaiShiwakeDenpyoTemp WHERE JimushoID = '0001' AND NaibuID = 1 AND KariBumonNaibuID = 99611")
                     Db.Exec("DELETE FROM M_ZaiBumonKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID IN (99611, 99612)")
                     Db.Exec("DELETE FROM M_ZaiBumonHaifuHassei WHERE JimushoID = '0001' AND NaibuID = 1 AND KyotsuhiBumonNaibuID = 99611")
                     Db.Exec("DELETE FROM M_ZaiBumonHaifuritsu WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = 99611")

@@ -8,7 +8,8 @@ Imports Jalnorex.Ixvorio.Framework.UI
 ''' stay locked) are typed with the keyboard (Enter and Tab from box to box), the account code 511 typed into 科目コード puts the cursor on that account's balance
 ''' (残高, not its name), and a balance typed there is stored for that department, account and the current period
 ''' when 確認 is pressed (which then clears the screen for the next department, as its code says, rather than closing
-''' it). Department, balance rows and the account's setting are the test's own and put back at the end.
+''' it); the department's code typed again, 出力指示 (F9) with 連月 and PDF prints the typed balance in the settlement
+''' column. Department, balance rows and the account's setting are the test's own and put back at the end.
 ''' </summary>
 <Collection("Database")>
 Public Class BBmZandakaInputJobTests
@@ -20,6 +21,7 @@ Public Class BBmZandakaInputJobTests
         Dim listed As String = Nothing, month As String = Nothing
         Dim stored As New List(Of String)()
         Dim job As New BMenuJob(Function(f) False)
+        Dim listing As String() = Nothing
         Using con As SqlConnection = Connection.Create("Pap05DB")
             con.Open()
             ' The department menu is offered only with the client's department management on (the user's own setting).
@@ -54,6 +56,20 @@ Public Class BBmZandakaInputJobTests
                                                  DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
                                                  Application.DoEvents()
                                              End Sub)
+                ' 出力指示 (F9) in its print dialog: 連月, PDF, 印刷 (F9).
+                Dim print As New BMenuJob(Function(f)
+                                              If Not f.Controls.Find("optOutputStyle1", True).Any() Then Return False
+                                              DirectCast(f.Controls.Find("optOutputStyle1", True).Single(), RadioButton).Checked = True
+                                              DirectCast(f.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                              BMenuJob.Press(f, 9)
+                                              Return False
+                                          End Function)
+                listing = Printed.Reports("ZaiBmZandakaRengetsuOutputEdit", Sub() print.Run("mnuBmZandakaInput", Sub(screen)
+                                                                                                                  Dim code As Control = screen.Controls.Find("uclBumonCode", True).Single()
+                                                                                                                  J02SwJobTests.TypeInto(code, "B49")
+                                                                                                                  PMsPage01JobTests.Validated(code)
+                                                                                                                  BMenuJob.Press(screen, 9)
+                                                                                                              End Sub))
                 Using cmd As New SqlCommand("SELECT K.KamokuCode, Z.KiKbn, Z.KarikataHasseiGaku13, Z.KashikataHasseiGaku13 FROM M_ZaiBumonKamokuZandaka AS Z INNER JOIN M_ZaiKanjoKamoku AS K ON K.JimushoID = Z.JimushoID AND K.NaibuID = Z.NaibuID AND K.KamokuNaibuID = Z.KamokuNaibuID WHERE Z.JimushoID = '0001' AND Z.NaibuID = 1 AND Z.BumonNaibuID = @p0", con)
                     cmd.Parameters.AddWithValue("@p0", BumonNaibuID)
                     Using reader As SqlDataReader = cmd.ExecuteReader()
@@ -72,6 +88,9 @@ Public Class BBmZandakaInputJobTests
         Assert.Equal("13", month)
         Assert.Equal("511 column 4", listed)
         Assert.Equal(New String() {"511 1 0 70000"}, stored.ToArray())
+        Dim text As String = Assert.Single(listing)
+        Assert.Contains("KamokuName: 売上高", text)
+        Assert.Contains("KessanZandaka: 70,000", text)
     End Sub
 
     ''' <summary>
