@@ -1674,6 +1674,17 @@ SELECT JimushoID, NaibuID, 1, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn,
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT JimushoID, NaibuID, 1, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime
   FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 5 AND (HyoKbn <> 3 OR GyoRenban IN (700, 800, 850, 900));
+-- the common-cost allocation of the department outputs (05-51 to 05-55, 087 Zai*OutputCreateLogic): the profit-and-loss
+-- totals used for departments (their BumonShiyoKbn, which 05-51 asks of a total's line as of an account's), and the totals
+-- under whose line the outputs print the allocation, "(内共通費配賦額)" (element RangeKyotsuhiOutput, KamokuKbn '1'): the
+-- allocated expenses' total 販売費及び一般管理費, whose line report 1's profit-and-loss table gets after 支払手数料
+UPDATE M_ZaiGokeiKamoku SET BumonShiyoKbn = 1 WHERE JimushoID = N'0001' AND NaibuID = 1 AND BSPLKbn = N'P';
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeKyotsuhiOutput', N'83', N'1', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+  VALUES (N'0001', 1, 1, 3, 790, 0, N'0', N'P', N'0', N'0', N'0', N'1', N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+SELECT G.JimushoID, G.NaibuID, 1, 3, 790, N'1', N'1', G.GokeiNaibuID, G.GokeiCode, G.GokeiCodeChar, 1, N'zai01', N'2026-04-01'
+  FROM M_ZaiGokeiKamoku AS G WHERE G.JimushoID = N'0001' AND G.NaibuID = 1 AND G.YosoKbn = N'83';
 -- the same lines for report 6, the account-style trial balance on blank paper (046 ZaiGtHakushiShisanhyoOutputCreateLogic
 -- reads report 6 for the trial balance's paper kind ShisanhyoPaperKbn '2', 勘定式(白紙)): the lines of report 5 above
 INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)

@@ -111,6 +111,47 @@ Public Class BBmRengetsuYosanKanriJobTests
     End Sub
 
     ''' <summary>
+    ''' 05-51 部門別損益計算書 and 05-52 部門別予算管理表 with 配賦額設定 含む (the screens' first choice): a common-cost
+    ''' department (971) that allocates 支払手数料 at 100 % to a department (972), as 05-32/05-35 store them, and an April
+    ''' voucher of 20,000 on 971. April, PDF (05-51: the departments under their parents), F9: the receiving department's
+    ''' 販売費及び一般管理費 holds the 20,000 allocated, printed under it as (内共通費配賦額), and its 営業損益 is lowered by it.
+    ''' </summary>
+    <Theory>
+    <InlineData("mnuBmSonnekiOutput", "ZaiBmSonnekiOutputEditControl", True, "KamokuName: 販売費及び一般管理費\n(?:(?!.*KamokuName).*\n)*?.*RuikeiKingaku2: 20,000\n(?:.*\n)*?.*KamokuName: \(内共通費配賦額\)\n(?:(?!.*KamokuName).*\n)*?.*RuikeiKingaku2: 20,000\n(?:.*\n)*?.*KamokuName: 営業損益\n(?:(?!.*KamokuName).*\n)*?.*RuikeiKingaku2: -20,000\n")>
+    <InlineData("mnuBmYosanKanriOutput", "ZaiBmYosanKanriOutputEditControl", False, "KamokuName: 販売費及び一般管理費\n(?:(?!.*KamokuName).*\n)*?.*TogetsuHassei: 20,000\n(?:.*\n)*?.*KamokuName: \(内共通費配賦額\)\n(?:(?!.*KamokuName).*\n)*?.*TogetsuHassei: 20,000\n(?:.*\n)*?.*KamokuName: 営業損益\n(?:(?!.*KamokuName).*\n)*?.*TogetsuHassei: -20,000\n")>
+    Public Sub AllocationIncludedCountsInTheReceivingDepartmentsTotals(menuID As String, report As String, byParents As Boolean, shown As String)
+        Dim job As New BMenuJob(Function(f) False)
+        Dim reports As String() = Nothing
+        ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}},
+            Sub()
+                Try
+                    Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 99631, '971', N'共通部門', '', '1', '0', '0', '0', 1)")
+                    Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 99632, '972', N'受入部門', '', '0', '0', '0', '0', 2)")
+                    Db.Exec("INSERT INTO M_ZaiBumonHaifuShukei (JimushoID, NaibuID, BumonNaibuID, HaihusakiBumonNaibuID, BumonCode, KyotsuhiBumon) VALUES ('0001', 1, 99631, 99632, '971', '1')")
+                    Db.Exec("INSERT INTO M_ZaiHaifuKijun (JimushoID, NaibuID, BumonNaibuID, KamokuNaibuID, HaifuKijunCode) VALUES ('0001', 1, 99631, 7, '1')")
+                    Db.Exec("INSERT INTO M_ZaiBumonHaifuritsu (JimushoID, NaibuID, BumonNaibuID, KamokuNaibuID, HaihusakiBumonNaibuID, Haifuritsu) VALUES ('0001', 1, 99631, 7, 99632, 1)")
+                    Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 99631, 0, '0', @p0, 7, 99631, 20000, 1, 20000, 20000)", New Date(2026, 4, 12))
+                    reports = Printed.Reports(report, Sub() job.Run(menuID, Sub(screen)
+                                                                               DirectCast(screen.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                                                               DirectCast(screen.Controls.Find("uclToOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                                                               If byParents Then DirectCast(screen.Controls.Find("optBumonHanniSelect1", True).Single(), RadioButton).Checked = True
+                                                                               DirectCast(screen.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                                                               BMenuJob.Press(screen, 9)
+                                                                           End Sub))
+                Finally
+                    Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99631")
+                    Db.Exec("DELETE FROM M_ZaiBumonHaifuritsu WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = 99631")
+                    Db.Exec("DELETE FROM M_ZaiHaifuKijun WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = 99631")
+                    Db.Exec("DELETE FROM M_ZaiBumonHaifuShukei WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = 99631")
+                    Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID IN (99631, 99632)")
+                End Try
+            End Sub)
+        Assert.Empty(job.Errors)
+        Assert.True(reports.Length = 1, String.Join(" | ", job.Messages))
+        Assert.Matches(shown, reports(0).Replace(vbCrLf, vbLf))
+    End Sub
+
+    ''' <summary>
     ''' 05-55 業績評価表 (mnuBmGyosekiHyokaOutput): an aggregation department (G1, kind 2 as 05-33 stores it, level 1) that
     ''' sums a department (A2, as its 設定 links it) and an April voucher of 6,060 on A2 (its balances recalculated as saving
     ''' a voucher does). April typed, the screen's first choice (the aggregation departments), PDF chosen: F9 prints G1's page
