@@ -1488,6 +1488,13 @@ SELECT K.JimushoID, K.NaibuID, 14, 1, K.KamokuCode, 0, N'0', N'P', N'0', N'0', N
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT K.JimushoID, K.NaibuID, 14, 1, K.KamokuCode, N'1', N'0', K.KamokuNaibuID, K.KamokuCode, K.KamokuCodeChar, 1, N'zai01', N'2026-04-01'
   FROM M_ZaiKanjoKamoku AS K WHERE K.JimushoID = N'0001' AND K.NaibuID = 1 AND K.BSPLKbn = N'P';
+-- each in the slot of its kind on the table's form, whose closing lines stand at 11, 12 and 50 (087 .4.vb:640-720: 11 the
+-- cost of sales, 12 line 6 less line 11, 50 the selling and administrative expenses; .3.vb:161 drops report lines there):
+-- 売上高 at 6, the line 12 subtracts 11 from, 仕入高 above 11 at 7, 支払手数料 after 12 at 13
+UPDATE M_ZaiChohyoOrder SET Renban = CASE Renban WHEN 511 THEN 6 WHEN 611 THEN 7 WHEN 741 THEN 13 ELSE Renban END
+ WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 14;
+UPDATE M_ZaiChohyoInyoKamoku SET GyoRenban = CASE GyoRenban WHEN 511 THEN 6 WHEN 611 THEN 7 WHEN 741 THEN 13 ELSE GyoRenban END
+ WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 14;
 -- the lines of the monthly income statement (report number 13, 026 ZaiKbRengetsuSonnekihyoOutputCreateLogic, 06-41's
 -- 月次損益計算表; its table 1 the sales statement): the form's lines are fixed slots (075
 -- ZaiKbRengetsuSonnekihyoEigyoOutputEdit names the accounts of lines 1-6, 8-14 and 17-45; the logic marks lines 1-7 as

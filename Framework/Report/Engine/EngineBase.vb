@@ -53,6 +53,10 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
             m_Page.Width = 8.268056!
             m_Page.Height = 11.69291!
             m_Page.Items.Add(New PageItem With {.Kind = "Form", .Name = formName, .Text = formName})
+            Dim fixedItems As String(,) = FormDefinitions.FixedItems(formName)
+            For i As Integer = 0 To fixedItems.GetLength(0) - 1
+                m_Page.Items.Add(New PageItem With {.Kind = "Label", .Name = fixedItems(i, 0), .Text = fixedItems(i, 1)})
+            Next
             If String.IsNullOrEmpty(m_Document.Name) Then
                 m_Document.Name = formName
             End If

@@ -153,10 +153,12 @@ Public Class BBmRengetsuYosanKanriJobTests
 
     ''' <summary>
     ''' 05-55 業績評価表 (mnuBmGyosekiHyokaOutput): an aggregation department (G1, kind 2 as 05-33 stores it, level 1) that
-    ''' sums a department (A2, as its 設定 links it) and an April voucher of 6,060 on A2 (its balances recalculated as saving
-    ''' a voucher does). April typed, the screen's first choice (the aggregation departments), PDF chosen: F9 prints G1's page
-    ''' with A2's column and 支払手数料's 6,060 (6 thousand) on its seeded line (report 14); G1's own column, with no figures,
-    ''' is left out as the logic leaves such columns out.
+    ''' sums a department (A2, as its 設定 links it) and April vouchers on A2 (its balances recalculated as saving a voucher
+    ''' does): a sale of 50,000, a purchase of 10,000 and 支払手数料 6,060. April typed, the screen's first choice (the
+    ''' aggregation departments), PDF chosen: F9 prints G1's page with A2's column, each voucher on its seeded line (report 14,
+    ''' in thousands, the output style's unit: 売上高 50 at line 6, 仕入高 10 at 7, 支払手数料 6 at 13) and the form's closing
+    ''' rows with their names: 売上原価 10 (11), 売上総利益 40 (12: line 6 less line 11), 販売費及び一般管理費 6 (50); G1's own
+    ''' column, with no figures, is left out as the logic leaves such columns out.
     ''' </summary>
     <Fact>
     Public Sub PerformanceTablePrintsTheAggregatedDepartmentsVoucher()
@@ -169,6 +171,8 @@ Public Class BBmRengetsuYosanKanriJobTests
                     Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 99622, 'A2', N'第二部門', '', '0', '0', '0', '0', 2)")
                     Db.Exec("INSERT INTO M_ZaiBumonHaifuShukei (JimushoID, NaibuID, BumonNaibuID, HaihusakiBumonNaibuID, BumonCode, KyotsuhiBumon) VALUES ('0001', 1, 99621, 99622, 'G1', '2')")
                     Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 99621, 0, '0', @p0, 7, 99622, 6060, 1, 6060, 6060)", New Date(2026, 4, 12))
+                    Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiBumonNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 99622, 0, '0', @p0, 1, 50000, 5, 99622, 50000, 50000)", New Date(2026, 4, 13))
+                    Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 99623, 0, '0', @p0, 6, 99622, 10000, 1, 10000, 10000)", New Date(2026, 4, 14))
                     Dim user As New Jalnorex.Ixvorio.Framework.Data.UserContextData() With {.JimushoID = "0001", .SubSystemID = "Zai"}
                     user.User.UserID = "zai01"
                     user.Komonsaki.NaibuID = 1
@@ -180,7 +184,7 @@ Public Class BBmRengetsuYosanKanriJobTests
                                                         BMenuJob.Press(screen, 9)
                                                     End Sub))
                 Finally
-                    Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99621")
+                    Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (99621, 99622, 99623)")
                     Db.Exec("DELETE FROM M_ZaiBumonKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID IN (99621, 99622)")
                     Db.Exec("DELETE FROM M_ZaiBumonHaifuShukei WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = 99621")
                     Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID IN (99621, 99622)")
@@ -190,9 +194,15 @@ Public Class BBmRengetsuYosanKanriJobTests
         Assert.True(reports.Length = 1, String.Join(" | ", job.Messages))
         Dim text As String = reports(0)
         Assert.Contains("BumonName(1): 第二部門", text)
-        Assert.Contains("KamokuName(741): 支払手数料", text)
         ' In thousand yen, the output style's unit.
-        Assert.Matches("TogetsuKingaku1\(741\): +6\s", text)
+        For Each line As String() In {({"6", "売上高", "50"}), ({"7", "仕入高", "10"}), ({"13", "支払手数料", "6"})}
+            Assert.Contains("KamokuName(" & line(0) & "): " & line(1), text)
+            Assert.Matches("TogetsuKingaku1\(" & line(0) & "\): +" & line(2) & "\s", text)
+        Next
+        For Each total As String() In {({"11", "売上原価", "10"}), ({"12", "売上総利益", "40"}), ({"50", "販売費及び一般管理費", "6"})}
+            Assert.Contains("Label Midashi(" & total(0) & "): " & total(1), text)
+            Assert.Matches("TogetsuKingaku1\(" & total(0) & "\): +" & total(2) & "\s", text)
+        Next
     End Sub
 
 End Class
