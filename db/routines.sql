@@ -1875,14 +1875,42 @@ RETURN (
 GO
 
 
+-- UF_ZaiFw2GetBumonNyuryokuMeisai (helper of the department balance functions): the amounts typed on 05-37 部門別残高登録
+-- (060 frmZaiBmZandakaInput, M_ZaiBumonKamokuZandaka of the year KiKbn) for the months the journal does not give, in the
+-- columns of UF_ZaiFwGetShiwakeTsukiMeisai: the settlement month 13, which the screen always leaves open, and in the
+-- current year the months before the journal's start month (the first month open for entry, UF_ZaiFwGetTsukiInfo
+-- ShiwakeInputUmu), which it leaves open while it locks the others as the vouchers' months. Each month gives a line
+-- KessanNashi 1 of its ...KessanNashi amounts and a line KessanNashi 0 of the rest of its plain amounts.
+CREATE FUNCTION UF_ZaiFw2GetBumonNyuryokuMeisai (@JimushoID nvarchar(20), @NaibuID int, @KiKbn int)
+RETURNS TABLE
+AS
+RETURN (
+    SELECT U.KamokuNaibuID, CAST(NULL AS int) AS HojoNaibuID, U.BumonNaibuID, U.Tsukisu, N.KessanNashi,
+           CASE WHEN N.KessanNashi = 1 THEN ISNULL(U.KariN, 0) ELSE ISNULL(U.Kari, 0) - ISNULL(U.KariN, 0) END AS Kari,
+           CASE WHEN N.KessanNashi = 1 THEN ISNULL(U.KashiN, 0) ELSE ISNULL(U.Kashi, 0) - ISNULL(U.KashiN, 0) END AS Kashi
+      FROM (SELECT Z.KamokuNaibuID, Z.BumonNaibuID, M.Tsukisu,
+                   CASE M.Tsukisu WHEN 1 THEN Z.KarikataHasseiGaku1 WHEN 2 THEN Z.KarikataHasseiGaku2 WHEN 3 THEN Z.KarikataHasseiGaku3 WHEN 4 THEN Z.KarikataHasseiGaku4 WHEN 5 THEN Z.KarikataHasseiGaku5 WHEN 6 THEN Z.KarikataHasseiGaku6 WHEN 7 THEN Z.KarikataHasseiGaku7 WHEN 8 THEN Z.KarikataHasseiGaku8 WHEN 9 THEN Z.KarikataHasseiGaku9 WHEN 10 THEN Z.KarikataHasseiGaku10 WHEN 11 THEN Z.KarikataHasseiGaku11 WHEN 12 THEN Z.KarikataHasseiGaku12 WHEN 13 THEN Z.KarikataHasseiGaku13 END AS Kari,
+                   CASE M.Tsukisu WHEN 1 THEN Z.KarikataHasseiGaku1KessanNashi WHEN 2 THEN Z.KarikataHasseiGaku2KessanNashi WHEN 3 THEN Z.KarikataHasseiGaku3KessanNashi WHEN 4 THEN Z.KarikataHasseiGaku4KessanNashi WHEN 5 THEN Z.KarikataHasseiGaku5KessanNashi WHEN 6 THEN Z.KarikataHasseiGaku6KessanNashi WHEN 7 THEN Z.KarikataHasseiGaku7KessanNashi WHEN 8 THEN Z.KarikataHasseiGaku8KessanNashi WHEN 9 THEN Z.KarikataHasseiGaku9KessanNashi WHEN 10 THEN Z.KarikataHasseiGaku10KessanNashi WHEN 11 THEN Z.KarikataHasseiGaku11KessanNashi WHEN 12 THEN Z.KarikataHasseiGaku12KessanNashi WHEN 13 THEN Z.KarikataHasseiGaku13KessanNashi END AS KariN,
+                   CASE M.Tsukisu WHEN 1 THEN Z.KashikataHasseiGaku1 WHEN 2 THEN Z.KashikataHasseiGaku2 WHEN 3 THEN Z.KashikataHasseiGaku3 WHEN 4 THEN Z.KashikataHasseiGaku4 WHEN 5 THEN Z.KashikataHasseiGaku5 WHEN 6 THEN Z.KashikataHasseiGaku6 WHEN 7 THEN Z.KashikataHasseiGaku7 WHEN 8 THEN Z.KashikataHasseiGaku8 WHEN 9 THEN Z.KashikataHasseiGaku9 WHEN 10 THEN Z.KashikataHasseiGaku10 WHEN 11 THEN Z.KashikataHasseiGaku11 WHEN 12 THEN Z.KashikataHasseiGaku12 WHEN 13 THEN Z.KashikataHasseiGaku13 END AS Kashi,
+                   CASE M.Tsukisu WHEN 1 THEN Z.KashikataHasseiGaku1KessanNashi WHEN 2 THEN Z.KashikataHasseiGaku2KessanNashi WHEN 3 THEN Z.KashikataHasseiGaku3KessanNashi WHEN 4 THEN Z.KashikataHasseiGaku4KessanNashi WHEN 5 THEN Z.KashikataHasseiGaku5KessanNashi WHEN 6 THEN Z.KashikataHasseiGaku6KessanNashi WHEN 7 THEN Z.KashikataHasseiGaku7KessanNashi WHEN 8 THEN Z.KashikataHasseiGaku8KessanNashi WHEN 9 THEN Z.KashikataHasseiGaku9KessanNashi WHEN 10 THEN Z.KashikataHasseiGaku10KessanNashi WHEN 11 THEN Z.KashikataHasseiGaku11KessanNashi WHEN 12 THEN Z.KashikataHasseiGaku12KessanNashi WHEN 13 THEN Z.KashikataHasseiGaku13KessanNashi END AS KashiN
+              FROM M_ZaiBumonKamokuZandaka AS Z
+             CROSS JOIN (SELECT 1 AS Tsukisu UNION ALL SELECT 2 UNION ALL SELECT 3 UNION ALL SELECT 4 UNION ALL SELECT 5 UNION ALL SELECT 6 UNION ALL SELECT 7 UNION ALL SELECT 8 UNION ALL SELECT 9 UNION ALL SELECT 10 UNION ALL SELECT 11 UNION ALL SELECT 12 UNION ALL SELECT 13) AS M
+             WHERE Z.JimushoID = @JimushoID AND Z.NaibuID = @NaibuID AND Z.KiKbn = CAST(@KiKbn AS nvarchar(2))
+               AND (M.Tsukisu = 13 OR (@KiKbn = 1 AND M.Tsukisu < ISNULL((SELECT MIN(T.Tsukisu) FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, 1) AS T
+                                                                          WHERE T.KiKbn = 1 AND T.ShiwakeInputUmu = 1), 1)))) AS U
+     CROSS JOIN (SELECT 1 AS KessanNashi UNION ALL SELECT 0) AS N
+)
+GO
+
 -- UF_ZaiFw2GetBumonHaifuCalc: the common-cost allocation of the year KiKbn, in the columns of C_ZaiBumonKyotsuhiHaifu (plus
 -- KamokuKbn '0'): one row per common-cost department (M_CmmZaiKomonsakiBumonInfo.KyotsuhiBumon 1), receiving department and
 -- account of its allocation rates (M_ZaiBumonHaifuritsu: BumonNaibuID the common-cost department, HaihusakiBumonNaibuID the
 -- receiving one, Haifuritsu a fraction, 1 for 100 %: 087 ZaiBmHaifugakuOutputCreateLogic prints it x 100), and one per
 -- common-cost department itself and account (its own figures, the first column and the rates' base of 087's statement;
 -- nothing allocated to it). For each month 1-13: the receiving department's own debit and credit totals of the
--- account (UF_ZaiFwGetShiwakeTsukiMeisai), its change (HasseiGaku: debit - credit for a debit account, credit - debit for a
--- credit account) and balance from month 1 (Zandaka, from 0), the allocated part of the common-cost department's change
+-- account (UF_ZaiFwGetShiwakeTsukiMeisai, and the amounts typed on 05-37, UF_ZaiFw2GetBumonNyuryokuMeisai), its change
+-- (HasseiGaku: debit - credit for a debit account, credit - debit for a credit account) and balance from month 1 (Zandaka,
+-- from 0), the allocated part of the common-cost department's change
 -- of the account (HaifuHasseiGaku, the change x Haifuritsu, rounded) and the allocations summed from month 1
 -- (HaifuRuikeiGaku). The ...KessanNashi columns leave out the settlement vouchers; the others hold them when
 -- @KessanShiwake is 'True' or '1'. Allocation bases other than the set rates (M_ZaiHaifuKijun codes 2-8) have no rate
@@ -2169,7 +2197,8 @@ RETURN (
                                                            AND KB.BumonNaibuID = R.BumonNaibuID AND KB.KyotsuhiBumon = 1
                       JOIN M_ZaiKanjoKamoku AS K0 ON K0.JimushoID = R.JimushoID AND K0.NaibuID = R.NaibuID AND K0.KamokuNaibuID = R.KamokuNaibuID
                      WHERE R.JimushoID = @JimushoID AND R.NaibuID = @NaibuID) AS P
-              LEFT JOIN UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, @KiKbn) AS L
+              LEFT JOIN (SELECT * FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, @KiKbn)
+                         UNION ALL SELECT * FROM UF_ZaiFw2GetBumonNyuryokuMeisai(@JimushoID, @NaibuID, @KiKbn)) AS L
                 ON L.KamokuNaibuID = P.KamokuNaibuID AND (L.BumonNaibuID = P.BumonNaibuID OR L.BumonNaibuID = P.KyotsuhiBumonNaibuID)
              GROUP BY P.KyotsuhiBumonNaibuID, P.BumonNaibuID, P.KamokuNaibuID, P.Ritsu, P.Sign) AS S
       JOIN M_CmmZaiKomonsakiBumonInfo AS B ON B.JimushoID = @JimushoID AND B.NaibuID = @NaibuID AND B.BumonNaibuID = S.BumonNaibuID
@@ -2448,12 +2477,15 @@ GO
 -- UF_ZaiFw2GetGokeiBumonZandaka: the department balances of the year KiKbn, in the columns of C_ZaiBumonGokeiZandaka: one row
 -- per department of the client (M_CmmZaiKomonsakiBumonInfo) and account in use (KamokuKbn '0'), and per department and total
 -- account (M_ZaiGokeiKamoku, KamokuKbn '1', summing the accounts that total into it directly or through total accounts under
--- it). For each month 1-13: the department's debit and credit totals (UF_ZaiFwGetShiwakeTsukiMeisai), the change
+-- it). For each month 1-13: the department's debit and credit totals (UF_ZaiFwGetShiwakeTsukiMeisai, and the amounts
+-- typed on 05-37, UF_ZaiFw2GetBumonNyuryokuMeisai), the change
 -- (HasseiGaku: debit - credit for a debit account, credit - debit for a credit account, by the total account's side for a
 -- total) and the balance from month 1 (Zandaka, from 0: no table keeps a department's opening balance); when @HaifuFlg is
 -- '1', the common-cost allocations the department receives (UF_ZaiFw2GetBumonHaifuCalc, HaifuHasseiGaku) and their sum from
--- month 1 (HaifuRuikeiGaku), else 0. The ...KessanNashi columns leave out the settlement vouchers; the others hold them when
--- @KessanShiwake is 'True' or '1'.
+-- month 1 (HaifuRuikeiGaku), else 0; a total account's allocations are signed by its side (an expense allocated lowers a
+-- profit total), and with @HaifuFlg '1' (the outputs' 配賦額 含む) they count in the total's change and balance too, as the
+-- outputs print them under the total as (内共通費配賦額). The ...KessanNashi columns leave out the settlement vouchers; the
+-- others hold them when @KessanShiwake is 'True' or '1'.
 CREATE FUNCTION UF_ZaiFw2GetGokeiBumonZandaka (@JimushoID nvarchar(20), @NaibuID int, @KiKbn int, @KessanShiwake nvarchar(10),
     @HaifuFlg nvarchar(2))
 RETURNS TABLE
@@ -2475,173 +2507,174 @@ RETURN (
           FROM UF_ZaiFw2GetBumonHaifuCalc(@JimushoID, @NaibuID, @KiKbn, @KessanShiwake) AS H
          GROUP BY H.BumonNaibuID, H.KamokuNaibuID
     ),
-    Kamoku (BumonNaibuID, KamokuNaibuID, ShukeisakiNaibuID, KariN1, KashiN1, KariN2, KashiN2, KariN3, KashiN3, KariN4, KashiN4, KariN5, KashiN5, KariN6, KashiN6, KariN7, KashiN7, KariN8, KashiN8, KariN9, KashiN9, KariN10, KashiN10, KariN11, KashiN11, KariN12, KashiN12, KariN13, KashiN13, KariF1, KashiF1, KariF2, KashiF2, KariF3, KashiF3, KariF4, KashiF4, KariF5, KashiF5, KariF6, KashiF6, KariF7, KashiF7, KariF8, KashiF8, KariF9, KashiF9, KariF10, KashiF10, KariF11, KashiF11, KariF12, KashiF12, KariF13, KashiF13, HN1, HN2, HN3, HN4, HN5, HN6, HN7, HN8, HN9, HN10, HN11, HN12, HN13, HF1, HF2, HF3, HF4, HF5, HF6, HF7, HF8, HF9, HF10, HF11, HF12, HF13) AS (
+    Kamoku (BumonNaibuID, KamokuNaibuID, ShukeisakiNaibuID, KariN1, KashiN1, KariN2, KashiN2, KariN3, KashiN3, KariN4, KashiN4, KariN5, KashiN5, KariN6, KashiN6, KariN7, KashiN7, KariN8, KashiN8, KariN9, KashiN9, KariN10, KashiN10, KariN11, KashiN11, KariN12, KashiN12, KariN13, KashiN13, KariF1, KashiF1, KariF2, KashiF2, KariF3, KashiF3, KariF4, KashiF4, KariF5, KashiF5, KariF6, KashiF6, KariF7, KashiF7, KariF8, KashiF8, KariF9, KashiF9, KariF10, KashiF10, KariF11, KashiF11, KariF12, KashiF12, KariF13, KashiF13, HN1, HN2, HN3, HN4, HN5, HN6, HN7, HN8, HN9, HN10, HN11, HN12, HN13, HF1, HF2, HF3, HF4, HF5, HF6, HF7, HF8, HF9, HF10, HF11, HF12, HF13, KSign) AS (
         SELECT B.BumonNaibuID, K.KamokuNaibuID, K.ShukeisakiNaibuID,
                ISNULL(SUM(CASE WHEN L.Tsukisu = 1 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN1, ISNULL(SUM(CASE WHEN L.Tsukisu = 1 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN1, ISNULL(SUM(CASE WHEN L.Tsukisu = 2 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN2, ISNULL(SUM(CASE WHEN L.Tsukisu = 2 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN2, ISNULL(SUM(CASE WHEN L.Tsukisu = 3 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN3, ISNULL(SUM(CASE WHEN L.Tsukisu = 3 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN3, ISNULL(SUM(CASE WHEN L.Tsukisu = 4 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN4, ISNULL(SUM(CASE WHEN L.Tsukisu = 4 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN4, ISNULL(SUM(CASE WHEN L.Tsukisu = 5 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN5, ISNULL(SUM(CASE WHEN L.Tsukisu = 5 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN5, ISNULL(SUM(CASE WHEN L.Tsukisu = 6 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN6, ISNULL(SUM(CASE WHEN L.Tsukisu = 6 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN6, ISNULL(SUM(CASE WHEN L.Tsukisu = 7 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN7, ISNULL(SUM(CASE WHEN L.Tsukisu = 7 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN7, ISNULL(SUM(CASE WHEN L.Tsukisu = 8 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN8, ISNULL(SUM(CASE WHEN L.Tsukisu = 8 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN8, ISNULL(SUM(CASE WHEN L.Tsukisu = 9 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN9, ISNULL(SUM(CASE WHEN L.Tsukisu = 9 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN9, ISNULL(SUM(CASE WHEN L.Tsukisu = 10 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN10, ISNULL(SUM(CASE WHEN L.Tsukisu = 10 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN10, ISNULL(SUM(CASE WHEN L.Tsukisu = 11 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN11, ISNULL(SUM(CASE WHEN L.Tsukisu = 11 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN11, ISNULL(SUM(CASE WHEN L.Tsukisu = 12 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN12, ISNULL(SUM(CASE WHEN L.Tsukisu = 12 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN12, ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN13, ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN13, ISNULL(SUM(CASE WHEN L.Tsukisu = 1 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF1, ISNULL(SUM(CASE WHEN L.Tsukisu = 1 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF1, ISNULL(SUM(CASE WHEN L.Tsukisu = 2 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF2, ISNULL(SUM(CASE WHEN L.Tsukisu = 2 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF2, ISNULL(SUM(CASE WHEN L.Tsukisu = 3 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF3, ISNULL(SUM(CASE WHEN L.Tsukisu = 3 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF3, ISNULL(SUM(CASE WHEN L.Tsukisu = 4 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF4, ISNULL(SUM(CASE WHEN L.Tsukisu = 4 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF4, ISNULL(SUM(CASE WHEN L.Tsukisu = 5 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF5, ISNULL(SUM(CASE WHEN L.Tsukisu = 5 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF5, ISNULL(SUM(CASE WHEN L.Tsukisu = 6 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF6, ISNULL(SUM(CASE WHEN L.Tsukisu = 6 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF6, ISNULL(SUM(CASE WHEN L.Tsukisu = 7 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF7, ISNULL(SUM(CASE WHEN L.Tsukisu = 7 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF7, ISNULL(SUM(CASE WHEN L.Tsukisu = 8 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF8, ISNULL(SUM(CASE WHEN L.Tsukisu = 8 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF8, ISNULL(SUM(CASE WHEN L.Tsukisu = 9 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF9, ISNULL(SUM(CASE WHEN L.Tsukisu = 9 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF9, ISNULL(SUM(CASE WHEN L.Tsukisu = 10 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF10, ISNULL(SUM(CASE WHEN L.Tsukisu = 10 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF10, ISNULL(SUM(CASE WHEN L.Tsukisu = 11 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF11, ISNULL(SUM(CASE WHEN L.Tsukisu = 11 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF11, ISNULL(SUM(CASE WHEN L.Tsukisu = 12 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF12, ISNULL(SUM(CASE WHEN L.Tsukisu = 12 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF12, ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF13, ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF13,
-               ISNULL(MAX(H.HN1), 0), ISNULL(MAX(H.HN2), 0), ISNULL(MAX(H.HN3), 0), ISNULL(MAX(H.HN4), 0), ISNULL(MAX(H.HN5), 0), ISNULL(MAX(H.HN6), 0), ISNULL(MAX(H.HN7), 0), ISNULL(MAX(H.HN8), 0), ISNULL(MAX(H.HN9), 0), ISNULL(MAX(H.HN10), 0), ISNULL(MAX(H.HN11), 0), ISNULL(MAX(H.HN12), 0), ISNULL(MAX(H.HN13), 0), ISNULL(MAX(H.HF1), 0), ISNULL(MAX(H.HF2), 0), ISNULL(MAX(H.HF3), 0), ISNULL(MAX(H.HF4), 0), ISNULL(MAX(H.HF5), 0), ISNULL(MAX(H.HF6), 0), ISNULL(MAX(H.HF7), 0), ISNULL(MAX(H.HF8), 0), ISNULL(MAX(H.HF9), 0), ISNULL(MAX(H.HF10), 0), ISNULL(MAX(H.HF11), 0), ISNULL(MAX(H.HF12), 0), ISNULL(MAX(H.HF13), 0)
+               ISNULL(MAX(H.HN1), 0), ISNULL(MAX(H.HN2), 0), ISNULL(MAX(H.HN3), 0), ISNULL(MAX(H.HN4), 0), ISNULL(MAX(H.HN5), 0), ISNULL(MAX(H.HN6), 0), ISNULL(MAX(H.HN7), 0), ISNULL(MAX(H.HN8), 0), ISNULL(MAX(H.HN9), 0), ISNULL(MAX(H.HN10), 0), ISNULL(MAX(H.HN11), 0), ISNULL(MAX(H.HN12), 0), ISNULL(MAX(H.HN13), 0), ISNULL(MAX(H.HF1), 0), ISNULL(MAX(H.HF2), 0), ISNULL(MAX(H.HF3), 0), ISNULL(MAX(H.HF4), 0), ISNULL(MAX(H.HF5), 0), ISNULL(MAX(H.HF6), 0), ISNULL(MAX(H.HF7), 0), ISNULL(MAX(H.HF8), 0), ISNULL(MAX(H.HF9), 0), ISNULL(MAX(H.HF10), 0), ISNULL(MAX(H.HF11), 0), ISNULL(MAX(H.HF12), 0), ISNULL(MAX(H.HF13), 0), CASE WHEN K.KariKashiKbn = '1' THEN -1 ELSE 1 END
           FROM M_CmmZaiKomonsakiBumonInfo AS B
          CROSS JOIN M_ZaiKanjoKamoku AS K
-          LEFT JOIN UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, @KiKbn) AS L ON L.BumonNaibuID = B.BumonNaibuID AND L.KamokuNaibuID = K.KamokuNaibuID
+          LEFT JOIN (SELECT * FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, @KiKbn)
+                     UNION ALL SELECT * FROM UF_ZaiFw2GetBumonNyuryokuMeisai(@JimushoID, @NaibuID, @KiKbn)) AS L ON L.BumonNaibuID = B.BumonNaibuID AND L.KamokuNaibuID = K.KamokuNaibuID
           LEFT JOIN Haifu AS H ON H.BumonNaibuID = B.BumonNaibuID AND H.KamokuNaibuID = K.KamokuNaibuID
          WHERE B.JimushoID = @JimushoID AND B.NaibuID = @NaibuID AND K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID AND K.ShiyoKbn = '1'
-         GROUP BY B.BumonNaibuID, K.KamokuNaibuID, K.ShukeisakiNaibuID
+         GROUP BY B.BumonNaibuID, K.KamokuNaibuID, K.ShukeisakiNaibuID, K.KariKashiKbn
     )
     SELECT A.BumonNaibuID, B.BumonCode, A.KamokuKbn, A.GokeiNaibuID, A.GokeiCode, A.GokeiCodeChar, A.GokeiHyojiName, A.HyoKbn,
            A.LevelKbn, A.SeifuKbn, A.ShukeisakiNaibuID, A.KariKashiKbn,
            A.KariN1 AS KarikataHasseiGaku1KessanNashi,
            A.KashiN1 AS KashikataHasseiGaku1KessanNashi,
-           A.Sign * (A.KariN1 - A.KashiN1) AS HasseiGaku1KessanNashi,
-           A.Sign * (A.KariN1 - A.KashiN1) AS Zandaka1KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HN1 ELSE 0 END AS HasseiGaku1KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HN1 ELSE 0 END AS Zandaka1KessanNashi,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 ELSE 0 END AS HaifuHasseiGaku1KessanNashi,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 ELSE 0 END AS HaifuRuikeiGaku1KessanNashi,
            A.KariN2 AS KarikataHasseiGaku2KessanNashi,
            A.KashiN2 AS KashikataHasseiGaku2KessanNashi,
-           A.Sign * (A.KariN2 - A.KashiN2) AS HasseiGaku2KessanNashi,
-           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) AS Zandaka2KessanNashi,
+           A.Sign * (A.KariN2 - A.KashiN2) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HN2 ELSE 0 END AS HasseiGaku2KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 ELSE 0 END AS Zandaka2KessanNashi,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN2 ELSE 0 END AS HaifuHasseiGaku2KessanNashi,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 ELSE 0 END AS HaifuRuikeiGaku2KessanNashi,
            A.KariN3 AS KarikataHasseiGaku3KessanNashi,
            A.KashiN3 AS KashikataHasseiGaku3KessanNashi,
-           A.Sign * (A.KariN3 - A.KashiN3) AS HasseiGaku3KessanNashi,
-           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) AS Zandaka3KessanNashi,
+           A.Sign * (A.KariN3 - A.KashiN3) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HN3 ELSE 0 END AS HasseiGaku3KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 ELSE 0 END AS Zandaka3KessanNashi,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN3 ELSE 0 END AS HaifuHasseiGaku3KessanNashi,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 ELSE 0 END AS HaifuRuikeiGaku3KessanNashi,
            A.KariN4 AS KarikataHasseiGaku4KessanNashi,
            A.KashiN4 AS KashikataHasseiGaku4KessanNashi,
-           A.Sign * (A.KariN4 - A.KashiN4) AS HasseiGaku4KessanNashi,
-           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) AS Zandaka4KessanNashi,
+           A.Sign * (A.KariN4 - A.KashiN4) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HN4 ELSE 0 END AS HasseiGaku4KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 ELSE 0 END AS Zandaka4KessanNashi,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN4 ELSE 0 END AS HaifuHasseiGaku4KessanNashi,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 ELSE 0 END AS HaifuRuikeiGaku4KessanNashi,
            A.KariN5 AS KarikataHasseiGaku5KessanNashi,
            A.KashiN5 AS KashikataHasseiGaku5KessanNashi,
-           A.Sign * (A.KariN5 - A.KashiN5) AS HasseiGaku5KessanNashi,
-           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + A.Sign * (A.KariN5 - A.KashiN5) AS Zandaka5KessanNashi,
+           A.Sign * (A.KariN5 - A.KashiN5) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HN5 ELSE 0 END AS HasseiGaku5KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + A.Sign * (A.KariN5 - A.KashiN5) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 + A.HN5 ELSE 0 END AS Zandaka5KessanNashi,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN5 ELSE 0 END AS HaifuHasseiGaku5KessanNashi,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 + A.HN5 ELSE 0 END AS HaifuRuikeiGaku5KessanNashi,
            A.KariN6 AS KarikataHasseiGaku6KessanNashi,
            A.KashiN6 AS KashikataHasseiGaku6KessanNashi,
-           A.Sign * (A.KariN6 - A.KashiN6) AS HasseiGaku6KessanNashi,
-           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + A.Sign * (A.KariN5 - A.KashiN5) + A.Sign * (A.KariN6 - A.KashiN6) AS Zandaka6KessanNashi,
+           A.Sign * (A.KariN6 - A.KashiN6) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HN6 ELSE 0 END AS HasseiGaku6KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + A.Sign * (A.KariN5 - A.KashiN5) + A.Sign * (A.KariN6 - A.KashiN6) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 + A.HN5 + A.HN6 ELSE 0 END AS Zandaka6KessanNashi,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN6 ELSE 0 END AS HaifuHasseiGaku6KessanNashi,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 + A.HN5 + A.HN6 ELSE 0 END AS HaifuRuikeiGaku6KessanNashi,
            A.KariN7 AS KarikataHasseiGaku7KessanNashi,
            A.KashiN7 AS KashikataHasseiGaku7KessanNashi,
-           A.Sign * (A.KariN7 - A.KashiN7) AS HasseiGaku7KessanNashi,
-           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + A.Sign * (A.KariN5 - A.KashiN5) + A.Sign * (A.KariN6 - A.KashiN6) + A.Sign * (A.KariN7 - A.KashiN7) AS Zandaka7KessanNashi,
+           A.Sign * (A.KariN7 - A.KashiN7) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HN7 ELSE 0 END AS HasseiGaku7KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + A.Sign * (A.KariN5 - A.KashiN5) + A.Sign * (A.KariN6 - A.KashiN6) + A.Sign * (A.KariN7 - A.KashiN7) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 + A.HN5 + A.HN6 + A.HN7 ELSE 0 END AS Zandaka7KessanNashi,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN7 ELSE 0 END AS HaifuHasseiGaku7KessanNashi,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 + A.HN5 + A.HN6 + A.HN7 ELSE 0 END AS HaifuRuikeiGaku7KessanNashi,
            A.KariN8 AS KarikataHasseiGaku8KessanNashi,
            A.KashiN8 AS KashikataHasseiGaku8KessanNashi,
-           A.Sign * (A.KariN8 - A.KashiN8) AS HasseiGaku8KessanNashi,
-           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + A.Sign * (A.KariN5 - A.KashiN5) + A.Sign * (A.KariN6 - A.KashiN6) + A.Sign * (A.KariN7 - A.KashiN7) + A.Sign * (A.KariN8 - A.KashiN8) AS Zandaka8KessanNashi,
+           A.Sign * (A.KariN8 - A.KashiN8) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HN8 ELSE 0 END AS HasseiGaku8KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + A.Sign * (A.KariN5 - A.KashiN5) + A.Sign * (A.KariN6 - A.KashiN6) + A.Sign * (A.KariN7 - A.KashiN7) + A.Sign * (A.KariN8 - A.KashiN8) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 + A.HN5 + A.HN6 + A.HN7 + A.HN8 ELSE 0 END AS Zandaka8KessanNashi,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN8 ELSE 0 END AS HaifuHasseiGaku8KessanNashi,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 + A.HN5 + A.HN6 + A.HN7 + A.HN8 ELSE 0 END AS HaifuRuikeiGaku8KessanNashi,
            A.KariN9 AS KarikataHasseiGaku9KessanNashi,
            A.KashiN9 AS KashikataHasseiGaku9KessanNashi,
-           A.Sign * (A.KariN9 - A.KashiN9) AS HasseiGaku9KessanNashi,
-           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + A.Sign * (A.KariN5 - A.KashiN5) + A.Sign * (A.KariN6 - A.KashiN6) + A.Sign * (A.KariN7 - A.KashiN7) + A.Sign * (A.KariN8 - A.KashiN8) + A.Sign * (A.KariN9 - A.KashiN9) AS Zandaka9KessanNashi,
+           A.Sign * (A.KariN9 - A.KashiN9) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HN9 ELSE 0 END AS HasseiGaku9KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + A.Sign * (A.KariN5 - A.KashiN5) + A.Sign * (A.KariN6 - A.KashiN6) + A.Sign * (A.KariN7 - A.KashiN7) + A.Sign * (A.KariN8 - A.KashiN8) + A.Sign * (A.KariN9 - A.KashiN9) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 + A.HN5 + A.HN6 + A.HN7 + A.HN8 + A.HN9 ELSE 0 END AS Zandaka9KessanNashi,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN9 ELSE 0 END AS HaifuHasseiGaku9KessanNashi,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 + A.HN5 + A.HN6 + A.HN7 + A.HN8 + A.HN9 ELSE 0 END AS HaifuRuikeiGaku9KessanNashi,
            A.KariN10 AS KarikataHasseiGaku10KessanNashi,
            A.KashiN10 AS KashikataHasseiGaku10KessanNashi,
-           A.Sign * (A.KariN10 - A.KashiN10) AS HasseiGaku10KessanNashi,
-           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + A.Sign * (A.KariN5 - A.KashiN5) + A.Sign * (A.KariN6 - A.KashiN6) + A.Sign * (A.KariN7 - A.KashiN7) + A.Sign * (A.KariN8 - A.KashiN8) + A.Sign * (A.KariN9 - A.KashiN9) + A.Sign * (A.KariN10 - A.KashiN10) AS Zandaka10KessanNashi,
+           A.Sign * (A.KariN10 - A.KashiN10) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HN10 ELSE 0 END AS HasseiGaku10KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + A.Sign * (A.KariN5 - A.KashiN5) + A.Sign * (A.KariN6 - A.KashiN6) + A.Sign * (A.KariN7 - A.KashiN7) + A.Sign * (A.KariN8 - A.KashiN8) + A.Sign * (A.KariN9 - A.KashiN9) + A.Sign * (A.KariN10 - A.KashiN10) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 + A.HN5 + A.HN6 + A.HN7 + A.HN8 + A.HN9 + A.HN10 ELSE 0 END AS Zandaka10KessanNashi,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN10 ELSE 0 END AS HaifuHasseiGaku10KessanNashi,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 + A.HN5 + A.HN6 + A.HN7 + A.HN8 + A.HN9 + A.HN10 ELSE 0 END AS HaifuRuikeiGaku10KessanNashi,
            A.KariN11 AS KarikataHasseiGaku11KessanNashi,
            A.KashiN11 AS KashikataHasseiGaku11KessanNashi,
-           A.Sign * (A.KariN11 - A.KashiN11) AS HasseiGaku11KessanNashi,
-           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + A.Sign * (A.KariN5 - A.KashiN5) + A.Sign * (A.KariN6 - A.KashiN6) + A.Sign * (A.KariN7 - A.KashiN7) + A.Sign * (A.KariN8 - A.KashiN8) + A.Sign * (A.KariN9 - A.KashiN9) + A.Sign * (A.KariN10 - A.KashiN10) + A.Sign * (A.KariN11 - A.KashiN11) AS Zandaka11KessanNashi,
+           A.Sign * (A.KariN11 - A.KashiN11) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HN11 ELSE 0 END AS HasseiGaku11KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + A.Sign * (A.KariN5 - A.KashiN5) + A.Sign * (A.KariN6 - A.KashiN6) + A.Sign * (A.KariN7 - A.KashiN7) + A.Sign * (A.KariN8 - A.KashiN8) + A.Sign * (A.KariN9 - A.KashiN9) + A.Sign * (A.KariN10 - A.KashiN10) + A.Sign * (A.KariN11 - A.KashiN11) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 + A.HN5 + A.HN6 + A.HN7 + A.HN8 + A.HN9 + A.HN10 + A.HN11 ELSE 0 END AS Zandaka11KessanNashi,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN11 ELSE 0 END AS HaifuHasseiGaku11KessanNashi,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 + A.HN5 + A.HN6 + A.HN7 + A.HN8 + A.HN9 + A.HN10 + A.HN11 ELSE 0 END AS HaifuRuikeiGaku11KessanNashi,
            A.KariN12 AS KarikataHasseiGaku12KessanNashi,
            A.KashiN12 AS KashikataHasseiGaku12KessanNashi,
-           A.Sign * (A.KariN12 - A.KashiN12) AS HasseiGaku12KessanNashi,
-           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + A.Sign * (A.KariN5 - A.KashiN5) + A.Sign * (A.KariN6 - A.KashiN6) + A.Sign * (A.KariN7 - A.KashiN7) + A.Sign * (A.KariN8 - A.KashiN8) + A.Sign * (A.KariN9 - A.KashiN9) + A.Sign * (A.KariN10 - A.KashiN10) + A.Sign * (A.KariN11 - A.KashiN11) + A.Sign * (A.KariN12 - A.KashiN12) AS Zandaka12KessanNashi,
+           A.Sign * (A.KariN12 - A.KashiN12) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HN12 ELSE 0 END AS HasseiGaku12KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + A.Sign * (A.KariN5 - A.KashiN5) + A.Sign * (A.KariN6 - A.KashiN6) + A.Sign * (A.KariN7 - A.KashiN7) + A.Sign * (A.KariN8 - A.KashiN8) + A.Sign * (A.KariN9 - A.KashiN9) + A.Sign * (A.KariN10 - A.KashiN10) + A.Sign * (A.KariN11 - A.KashiN11) + A.Sign * (A.KariN12 - A.KashiN12) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 + A.HN5 + A.HN6 + A.HN7 + A.HN8 + A.HN9 + A.HN10 + A.HN11 + A.HN12 ELSE 0 END AS Zandaka12KessanNashi,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN12 ELSE 0 END AS HaifuHasseiGaku12KessanNashi,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 + A.HN5 + A.HN6 + A.HN7 + A.HN8 + A.HN9 + A.HN10 + A.HN11 + A.HN12 ELSE 0 END AS HaifuRuikeiGaku12KessanNashi,
            A.KariN13 AS KarikataHasseiGaku13KessanNashi,
            A.KashiN13 AS KashikataHasseiGaku13KessanNashi,
-           A.Sign * (A.KariN13 - A.KashiN13) AS HasseiGaku13KessanNashi,
-           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + A.Sign * (A.KariN5 - A.KashiN5) + A.Sign * (A.KariN6 - A.KashiN6) + A.Sign * (A.KariN7 - A.KashiN7) + A.Sign * (A.KariN8 - A.KashiN8) + A.Sign * (A.KariN9 - A.KashiN9) + A.Sign * (A.KariN10 - A.KashiN10) + A.Sign * (A.KariN11 - A.KashiN11) + A.Sign * (A.KariN12 - A.KashiN12) + A.Sign * (A.KariN13 - A.KashiN13) AS Zandaka13KessanNashi,
+           A.Sign * (A.KariN13 - A.KashiN13) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HN13 ELSE 0 END AS HasseiGaku13KessanNashi,
+           A.Sign * (A.KariN1 - A.KashiN1) + A.Sign * (A.KariN2 - A.KashiN2) + A.Sign * (A.KariN3 - A.KashiN3) + A.Sign * (A.KariN4 - A.KashiN4) + A.Sign * (A.KariN5 - A.KashiN5) + A.Sign * (A.KariN6 - A.KashiN6) + A.Sign * (A.KariN7 - A.KashiN7) + A.Sign * (A.KariN8 - A.KashiN8) + A.Sign * (A.KariN9 - A.KashiN9) + A.Sign * (A.KariN10 - A.KashiN10) + A.Sign * (A.KariN11 - A.KashiN11) + A.Sign * (A.KariN12 - A.KashiN12) + A.Sign * (A.KariN13 - A.KashiN13) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 + A.HN5 + A.HN6 + A.HN7 + A.HN8 + A.HN9 + A.HN10 + A.HN11 + A.HN12 + A.HN13 ELSE 0 END AS Zandaka13KessanNashi,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN13 ELSE 0 END AS HaifuHasseiGaku13KessanNashi,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HN1 + A.HN2 + A.HN3 + A.HN4 + A.HN5 + A.HN6 + A.HN7 + A.HN8 + A.HN9 + A.HN10 + A.HN11 + A.HN12 + A.HN13 ELSE 0 END AS HaifuRuikeiGaku13KessanNashi,
            A.KariF1 AS KarikataHasseiGaku1,
            A.KashiF1 AS KashikataHasseiGaku1,
-           A.Sign * (A.KariF1 - A.KashiF1) AS HasseiGaku1,
-           A.Sign * (A.KariF1 - A.KashiF1) AS Zandaka1,
+           A.Sign * (A.KariF1 - A.KashiF1) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HF1 ELSE 0 END AS HasseiGaku1,
+           A.Sign * (A.KariF1 - A.KashiF1) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HF1 ELSE 0 END AS Zandaka1,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 ELSE 0 END AS HaifuHasseiGaku1,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 ELSE 0 END AS HaifuRuikeiGaku1,
            A.KariF2 AS KarikataHasseiGaku2,
            A.KashiF2 AS KashikataHasseiGaku2,
-           A.Sign * (A.KariF2 - A.KashiF2) AS HasseiGaku2,
-           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) AS Zandaka2,
+           A.Sign * (A.KariF2 - A.KashiF2) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HF2 ELSE 0 END AS HasseiGaku2,
+           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 ELSE 0 END AS Zandaka2,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF2 ELSE 0 END AS HaifuHasseiGaku2,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 ELSE 0 END AS HaifuRuikeiGaku2,
            A.KariF3 AS KarikataHasseiGaku3,
            A.KashiF3 AS KashikataHasseiGaku3,
-           A.Sign * (A.KariF3 - A.KashiF3) AS HasseiGaku3,
-           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) AS Zandaka3,
+           A.Sign * (A.KariF3 - A.KashiF3) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HF3 ELSE 0 END AS HasseiGaku3,
+           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 ELSE 0 END AS Zandaka3,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF3 ELSE 0 END AS HaifuHasseiGaku3,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 ELSE 0 END AS HaifuRuikeiGaku3,
            A.KariF4 AS KarikataHasseiGaku4,
            A.KashiF4 AS KashikataHasseiGaku4,
-           A.Sign * (A.KariF4 - A.KashiF4) AS HasseiGaku4,
-           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) AS Zandaka4,
+           A.Sign * (A.KariF4 - A.KashiF4) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HF4 ELSE 0 END AS HasseiGaku4,
+           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 ELSE 0 END AS Zandaka4,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF4 ELSE 0 END AS HaifuHasseiGaku4,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 ELSE 0 END AS HaifuRuikeiGaku4,
            A.KariF5 AS KarikataHasseiGaku5,
            A.KashiF5 AS KashikataHasseiGaku5,
-           A.Sign * (A.KariF5 - A.KashiF5) AS HasseiGaku5,
-           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + A.Sign * (A.KariF5 - A.KashiF5) AS Zandaka5,
+           A.Sign * (A.KariF5 - A.KashiF5) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HF5 ELSE 0 END AS HasseiGaku5,
+           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + A.Sign * (A.KariF5 - A.KashiF5) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 + A.HF5 ELSE 0 END AS Zandaka5,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF5 ELSE 0 END AS HaifuHasseiGaku5,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 + A.HF5 ELSE 0 END AS HaifuRuikeiGaku5,
            A.KariF6 AS KarikataHasseiGaku6,
            A.KashiF6 AS KashikataHasseiGaku6,
-           A.Sign * (A.KariF6 - A.KashiF6) AS HasseiGaku6,
-           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + A.Sign * (A.KariF5 - A.KashiF5) + A.Sign * (A.KariF6 - A.KashiF6) AS Zandaka6,
+           A.Sign * (A.KariF6 - A.KashiF6) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HF6 ELSE 0 END AS HasseiGaku6,
+           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + A.Sign * (A.KariF5 - A.KashiF5) + A.Sign * (A.KariF6 - A.KashiF6) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 + A.HF5 + A.HF6 ELSE 0 END AS Zandaka6,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF6 ELSE 0 END AS HaifuHasseiGaku6,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 + A.HF5 + A.HF6 ELSE 0 END AS HaifuRuikeiGaku6,
            A.KariF7 AS KarikataHasseiGaku7,
            A.KashiF7 AS KashikataHasseiGaku7,
-           A.Sign * (A.KariF7 - A.KashiF7) AS HasseiGaku7,
-           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + A.Sign * (A.KariF5 - A.KashiF5) + A.Sign * (A.KariF6 - A.KashiF6) + A.Sign * (A.KariF7 - A.KashiF7) AS Zandaka7,
+           A.Sign * (A.KariF7 - A.KashiF7) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HF7 ELSE 0 END AS HasseiGaku7,
+           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + A.Sign * (A.KariF5 - A.KashiF5) + A.Sign * (A.KariF6 - A.KashiF6) + A.Sign * (A.KariF7 - A.KashiF7) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 + A.HF5 + A.HF6 + A.HF7 ELSE 0 END AS Zandaka7,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF7 ELSE 0 END AS HaifuHasseiGaku7,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 + A.HF5 + A.HF6 + A.HF7 ELSE 0 END AS HaifuRuikeiGaku7,
            A.KariF8 AS KarikataHasseiGaku8,
            A.KashiF8 AS KashikataHasseiGaku8,
-           A.Sign * (A.KariF8 - A.KashiF8) AS HasseiGaku8,
-           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + A.Sign * (A.KariF5 - A.KashiF5) + A.Sign * (A.KariF6 - A.KashiF6) + A.Sign * (A.KariF7 - A.KashiF7) + A.Sign * (A.KariF8 - A.KashiF8) AS Zandaka8,
+           A.Sign * (A.KariF8 - A.KashiF8) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HF8 ELSE 0 END AS HasseiGaku8,
+           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + A.Sign * (A.KariF5 - A.KashiF5) + A.Sign * (A.KariF6 - A.KashiF6) + A.Sign * (A.KariF7 - A.KashiF7) + A.Sign * (A.KariF8 - A.KashiF8) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 + A.HF5 + A.HF6 + A.HF7 + A.HF8 ELSE 0 END AS Zandaka8,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF8 ELSE 0 END AS HaifuHasseiGaku8,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 + A.HF5 + A.HF6 + A.HF7 + A.HF8 ELSE 0 END AS HaifuRuikeiGaku8,
            A.KariF9 AS KarikataHasseiGaku9,
            A.KashiF9 AS KashikataHasseiGaku9,
-           A.Sign * (A.KariF9 - A.KashiF9) AS HasseiGaku9,
-           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + A.Sign * (A.KariF5 - A.KashiF5) + A.Sign * (A.KariF6 - A.KashiF6) + A.Sign * (A.KariF7 - A.KashiF7) + A.Sign * (A.KariF8 - A.KashiF8) + A.Sign * (A.KariF9 - A.KashiF9) AS Zandaka9,
+           A.Sign * (A.KariF9 - A.KashiF9) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HF9 ELSE 0 END AS HasseiGaku9,
+           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + A.Sign * (A.KariF5 - A.KashiF5) + A.Sign * (A.KariF6 - A.KashiF6) + A.Sign * (A.KariF7 - A.KashiF7) + A.Sign * (A.KariF8 - A.KashiF8) + A.Sign * (A.KariF9 - A.KashiF9) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 + A.HF5 + A.HF6 + A.HF7 + A.HF8 + A.HF9 ELSE 0 END AS Zandaka9,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF9 ELSE 0 END AS HaifuHasseiGaku9,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 + A.HF5 + A.HF6 + A.HF7 + A.HF8 + A.HF9 ELSE 0 END AS HaifuRuikeiGaku9,
            A.KariF10 AS KarikataHasseiGaku10,
            A.KashiF10 AS KashikataHasseiGaku10,
-           A.Sign * (A.KariF10 - A.KashiF10) AS HasseiGaku10,
-           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + A.Sign * (A.KariF5 - A.KashiF5) + A.Sign * (A.KariF6 - A.KashiF6) + A.Sign * (A.KariF7 - A.KashiF7) + A.Sign * (A.KariF8 - A.KashiF8) + A.Sign * (A.KariF9 - A.KashiF9) + A.Sign * (A.KariF10 - A.KashiF10) AS Zandaka10,
+           A.Sign * (A.KariF10 - A.KashiF10) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HF10 ELSE 0 END AS HasseiGaku10,
+           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + A.Sign * (A.KariF5 - A.KashiF5) + A.Sign * (A.KariF6 - A.KashiF6) + A.Sign * (A.KariF7 - A.KashiF7) + A.Sign * (A.KariF8 - A.KashiF8) + A.Sign * (A.KariF9 - A.KashiF9) + A.Sign * (A.KariF10 - A.KashiF10) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 + A.HF5 + A.HF6 + A.HF7 + A.HF8 + A.HF9 + A.HF10 ELSE 0 END AS Zandaka10,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF10 ELSE 0 END AS HaifuHasseiGaku10,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 + A.HF5 + A.HF6 + A.HF7 + A.HF8 + A.HF9 + A.HF10 ELSE 0 END AS HaifuRuikeiGaku10,
            A.KariF11 AS KarikataHasseiGaku11,
            A.KashiF11 AS KashikataHasseiGaku11,
-           A.Sign * (A.KariF11 - A.KashiF11) AS HasseiGaku11,
-           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + A.Sign * (A.KariF5 - A.KashiF5) + A.Sign * (A.KariF6 - A.KashiF6) + A.Sign * (A.KariF7 - A.KashiF7) + A.Sign * (A.KariF8 - A.KashiF8) + A.Sign * (A.KariF9 - A.KashiF9) + A.Sign * (A.KariF10 - A.KashiF10) + A.Sign * (A.KariF11 - A.KashiF11) AS Zandaka11,
+           A.Sign * (A.KariF11 - A.KashiF11) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HF11 ELSE 0 END AS HasseiGaku11,
+           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + A.Sign * (A.KariF5 - A.KashiF5) + A.Sign * (A.KariF6 - A.KashiF6) + A.Sign * (A.KariF7 - A.KashiF7) + A.Sign * (A.KariF8 - A.KashiF8) + A.Sign * (A.KariF9 - A.KashiF9) + A.Sign * (A.KariF10 - A.KashiF10) + A.Sign * (A.KariF11 - A.KashiF11) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 + A.HF5 + A.HF6 + A.HF7 + A.HF8 + A.HF9 + A.HF10 + A.HF11 ELSE 0 END AS Zandaka11,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF11 ELSE 0 END AS HaifuHasseiGaku11,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 + A.HF5 + A.HF6 + A.HF7 + A.HF8 + A.HF9 + A.HF10 + A.HF11 ELSE 0 END AS HaifuRuikeiGaku11,
            A.KariF12 AS KarikataHasseiGaku12,
            A.KashiF12 AS KashikataHasseiGaku12,
-           A.Sign * (A.KariF12 - A.KashiF12) AS HasseiGaku12,
-           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + A.Sign * (A.KariF5 - A.KashiF5) + A.Sign * (A.KariF6 - A.KashiF6) + A.Sign * (A.KariF7 - A.KashiF7) + A.Sign * (A.KariF8 - A.KashiF8) + A.Sign * (A.KariF9 - A.KashiF9) + A.Sign * (A.KariF10 - A.KashiF10) + A.Sign * (A.KariF11 - A.KashiF11) + A.Sign * (A.KariF12 - A.KashiF12) AS Zandaka12,
+           A.Sign * (A.KariF12 - A.KashiF12) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HF12 ELSE 0 END AS HasseiGaku12,
+           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + A.Sign * (A.KariF5 - A.KashiF5) + A.Sign * (A.KariF6 - A.KashiF6) + A.Sign * (A.KariF7 - A.KashiF7) + A.Sign * (A.KariF8 - A.KashiF8) + A.Sign * (A.KariF9 - A.KashiF9) + A.Sign * (A.KariF10 - A.KashiF10) + A.Sign * (A.KariF11 - A.KashiF11) + A.Sign * (A.KariF12 - A.KashiF12) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 + A.HF5 + A.HF6 + A.HF7 + A.HF8 + A.HF9 + A.HF10 + A.HF11 + A.HF12 ELSE 0 END AS Zandaka12,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF12 ELSE 0 END AS HaifuHasseiGaku12,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 + A.HF5 + A.HF6 + A.HF7 + A.HF8 + A.HF9 + A.HF10 + A.HF11 + A.HF12 ELSE 0 END AS HaifuRuikeiGaku12,
            A.KariF13 AS KarikataHasseiGaku13,
            A.KashiF13 AS KashikataHasseiGaku13,
-           A.Sign * (A.KariF13 - A.KashiF13) AS HasseiGaku13,
-           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + A.Sign * (A.KariF5 - A.KashiF5) + A.Sign * (A.KariF6 - A.KashiF6) + A.Sign * (A.KariF7 - A.KashiF7) + A.Sign * (A.KariF8 - A.KashiF8) + A.Sign * (A.KariF9 - A.KashiF9) + A.Sign * (A.KariF10 - A.KashiF10) + A.Sign * (A.KariF11 - A.KashiF11) + A.Sign * (A.KariF12 - A.KashiF12) + A.Sign * (A.KariF13 - A.KashiF13) AS Zandaka13,
+           A.Sign * (A.KariF13 - A.KashiF13) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HF13 ELSE 0 END AS HasseiGaku13,
+           A.Sign * (A.KariF1 - A.KashiF1) + A.Sign * (A.KariF2 - A.KashiF2) + A.Sign * (A.KariF3 - A.KashiF3) + A.Sign * (A.KariF4 - A.KashiF4) + A.Sign * (A.KariF5 - A.KashiF5) + A.Sign * (A.KariF6 - A.KashiF6) + A.Sign * (A.KariF7 - A.KashiF7) + A.Sign * (A.KariF8 - A.KashiF8) + A.Sign * (A.KariF9 - A.KashiF9) + A.Sign * (A.KariF10 - A.KashiF10) + A.Sign * (A.KariF11 - A.KashiF11) + A.Sign * (A.KariF12 - A.KashiF12) + A.Sign * (A.KariF13 - A.KashiF13) + CASE WHEN A.KamokuKbn = '1' AND CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 + A.HF5 + A.HF6 + A.HF7 + A.HF8 + A.HF9 + A.HF10 + A.HF11 + A.HF12 + A.HF13 ELSE 0 END AS Zandaka13,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF13 ELSE 0 END AS HaifuHasseiGaku13,
            CASE WHEN CAST(@HaifuFlg AS int) = 1 THEN A.HF1 + A.HF2 + A.HF3 + A.HF4 + A.HF5 + A.HF6 + A.HF7 + A.HF8 + A.HF9 + A.HF10 + A.HF11 + A.HF12 + A.HF13 ELSE 0 END AS HaifuRuikeiGaku13
       FROM (SELECT A0.BumonNaibuID, CAST('0' AS nvarchar(2)) AS KamokuKbn, K.KamokuNaibuID AS GokeiNaibuID, K.KamokuCode AS GokeiCode,
@@ -2651,7 +2684,7 @@ RETURN (
               JOIN M_ZaiKanjoKamoku AS K ON K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID AND K.KamokuNaibuID = A0.KamokuNaibuID
             UNION ALL
             SELECT B0.BumonNaibuID, CAST('1' AS nvarchar(2)), G.GokeiNaibuID, G.GokeiCode, G.GokeiCodeChar, G.HyojiName, G.HyoKbn, G.LevelKbn,
-                   G.SeifuKbn, G.ShukeisakiNaibuID, G.KariKashiKbn, CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KariN1), 0), ISNULL(SUM(A0.KashiN1), 0), ISNULL(SUM(A0.KariN2), 0), ISNULL(SUM(A0.KashiN2), 0), ISNULL(SUM(A0.KariN3), 0), ISNULL(SUM(A0.KashiN3), 0), ISNULL(SUM(A0.KariN4), 0), ISNULL(SUM(A0.KashiN4), 0), ISNULL(SUM(A0.KariN5), 0), ISNULL(SUM(A0.KashiN5), 0), ISNULL(SUM(A0.KariN6), 0), ISNULL(SUM(A0.KashiN6), 0), ISNULL(SUM(A0.KariN7), 0), ISNULL(SUM(A0.KashiN7), 0), ISNULL(SUM(A0.KariN8), 0), ISNULL(SUM(A0.KashiN8), 0), ISNULL(SUM(A0.KariN9), 0), ISNULL(SUM(A0.KashiN9), 0), ISNULL(SUM(A0.KariN10), 0), ISNULL(SUM(A0.KashiN10), 0), ISNULL(SUM(A0.KariN11), 0), ISNULL(SUM(A0.KashiN11), 0), ISNULL(SUM(A0.KariN12), 0), ISNULL(SUM(A0.KashiN12), 0), ISNULL(SUM(A0.KariN13), 0), ISNULL(SUM(A0.KashiN13), 0), ISNULL(SUM(A0.KariF1), 0), ISNULL(SUM(A0.KashiF1), 0), ISNULL(SUM(A0.KariF2), 0), ISNULL(SUM(A0.KashiF2), 0), ISNULL(SUM(A0.KariF3), 0), ISNULL(SUM(A0.KashiF3), 0), ISNULL(SUM(A0.KariF4), 0), ISNULL(SUM(A0.KashiF4), 0), ISNULL(SUM(A0.KariF5), 0), ISNULL(SUM(A0.KashiF5), 0), ISNULL(SUM(A0.KariF6), 0), ISNULL(SUM(A0.KashiF6), 0), ISNULL(SUM(A0.KariF7), 0), ISNULL(SUM(A0.KashiF7), 0), ISNULL(SUM(A0.KariF8), 0), ISNULL(SUM(A0.KashiF8), 0), ISNULL(SUM(A0.KariF9), 0), ISNULL(SUM(A0.KashiF9), 0), ISNULL(SUM(A0.KariF10), 0), ISNULL(SUM(A0.KashiF10), 0), ISNULL(SUM(A0.KariF11), 0), ISNULL(SUM(A0.KashiF11), 0), ISNULL(SUM(A0.KariF12), 0), ISNULL(SUM(A0.KashiF12), 0), ISNULL(SUM(A0.KariF13), 0), ISNULL(SUM(A0.KashiF13), 0), ISNULL(SUM(A0.HN1), 0), ISNULL(SUM(A0.HN2), 0), ISNULL(SUM(A0.HN3), 0), ISNULL(SUM(A0.HN4), 0), ISNULL(SUM(A0.HN5), 0), ISNULL(SUM(A0.HN6), 0), ISNULL(SUM(A0.HN7), 0), ISNULL(SUM(A0.HN8), 0), ISNULL(SUM(A0.HN9), 0), ISNULL(SUM(A0.HN10), 0), ISNULL(SUM(A0.HN11), 0), ISNULL(SUM(A0.HN12), 0), ISNULL(SUM(A0.HN13), 0), ISNULL(SUM(A0.HF1), 0), ISNULL(SUM(A0.HF2), 0), ISNULL(SUM(A0.HF3), 0), ISNULL(SUM(A0.HF4), 0), ISNULL(SUM(A0.HF5), 0), ISNULL(SUM(A0.HF6), 0), ISNULL(SUM(A0.HF7), 0), ISNULL(SUM(A0.HF8), 0), ISNULL(SUM(A0.HF9), 0), ISNULL(SUM(A0.HF10), 0), ISNULL(SUM(A0.HF11), 0), ISNULL(SUM(A0.HF12), 0), ISNULL(SUM(A0.HF13), 0)
+                   G.SeifuKbn, G.ShukeisakiNaibuID, G.KariKashiKbn, CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KariN1), 0), ISNULL(SUM(A0.KashiN1), 0), ISNULL(SUM(A0.KariN2), 0), ISNULL(SUM(A0.KashiN2), 0), ISNULL(SUM(A0.KariN3), 0), ISNULL(SUM(A0.KashiN3), 0), ISNULL(SUM(A0.KariN4), 0), ISNULL(SUM(A0.KashiN4), 0), ISNULL(SUM(A0.KariN5), 0), ISNULL(SUM(A0.KashiN5), 0), ISNULL(SUM(A0.KariN6), 0), ISNULL(SUM(A0.KashiN6), 0), ISNULL(SUM(A0.KariN7), 0), ISNULL(SUM(A0.KashiN7), 0), ISNULL(SUM(A0.KariN8), 0), ISNULL(SUM(A0.KashiN8), 0), ISNULL(SUM(A0.KariN9), 0), ISNULL(SUM(A0.KashiN9), 0), ISNULL(SUM(A0.KariN10), 0), ISNULL(SUM(A0.KashiN10), 0), ISNULL(SUM(A0.KariN11), 0), ISNULL(SUM(A0.KashiN11), 0), ISNULL(SUM(A0.KariN12), 0), ISNULL(SUM(A0.KashiN12), 0), ISNULL(SUM(A0.KariN13), 0), ISNULL(SUM(A0.KashiN13), 0), ISNULL(SUM(A0.KariF1), 0), ISNULL(SUM(A0.KashiF1), 0), ISNULL(SUM(A0.KariF2), 0), ISNULL(SUM(A0.KashiF2), 0), ISNULL(SUM(A0.KariF3), 0), ISNULL(SUM(A0.KashiF3), 0), ISNULL(SUM(A0.KariF4), 0), ISNULL(SUM(A0.KashiF4), 0), ISNULL(SUM(A0.KariF5), 0), ISNULL(SUM(A0.KashiF5), 0), ISNULL(SUM(A0.KariF6), 0), ISNULL(SUM(A0.KashiF6), 0), ISNULL(SUM(A0.KariF7), 0), ISNULL(SUM(A0.KashiF7), 0), ISNULL(SUM(A0.KariF8), 0), ISNULL(SUM(A0.KashiF8), 0), ISNULL(SUM(A0.KariF9), 0), ISNULL(SUM(A0.KashiF9), 0), ISNULL(SUM(A0.KariF10), 0), ISNULL(SUM(A0.KashiF10), 0), ISNULL(SUM(A0.KariF11), 0), ISNULL(SUM(A0.KashiF11), 0), ISNULL(SUM(A0.KariF12), 0), ISNULL(SUM(A0.KashiF12), 0), ISNULL(SUM(A0.KariF13), 0), ISNULL(SUM(A0.KashiF13), 0), ISNULL(SUM(A0.KSign * A0.HN1), 0) * CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KSign * A0.HN2), 0) * CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KSign * A0.HN3), 0) * CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KSign * A0.HN4), 0) * CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KSign * A0.HN5), 0) * CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KSign * A0.HN6), 0) * CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KSign * A0.HN7), 0) * CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KSign * A0.HN8), 0) * CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KSign * A0.HN9), 0) * CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KSign * A0.HN10), 0) * CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KSign * A0.HN11), 0) * CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KSign * A0.HN12), 0) * CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KSign * A0.HN13), 0) * CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KSign * A0.HF1), 0) * CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KSign * A0.HF2), 0) * CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KSign * A0.HF3), 0) * CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KSign * A0.HF4), 0) * CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KSign * A0.HF5), 0) * CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KSign * A0.HF6), 0) * CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KSign * A0.HF7), 0) * CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KSign * A0.HF8), 0) * CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KSign * A0.HF9), 0) * CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KSign * A0.HF10), 0) * CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KSign * A0.HF11), 0) * CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KSign * A0.HF12), 0) * CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, ISNULL(SUM(A0.KSign * A0.HF13), 0) * CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END
               FROM M_CmmZaiKomonsakiBumonInfo AS B0
              CROSS JOIN M_ZaiGokeiKamoku AS G
               LEFT JOIN GokeiTree AS T ON T.GokeiNaibuID = G.GokeiNaibuID
@@ -2750,7 +2783,9 @@ GO
 -- the year after it ('0'): the monthly debit and credit totals (months 1-13, with and without the settlement vouchers) of
 -- every account (M_ZaiKamokuZandaka) and sub-account (M_ZaiHojoZandaka), keeping their opening balances (KishuZandaka), and
 -- of every department and account (M_ZaiBumonKamokuZandaka) and department, account and sub-account
--- (M_ZaiBumonHojoKamokuZandaka) the journal names, as UF_ZaiFwGetShiwakeTsukiMeisai sorts the vouchers into months; with
+-- (M_ZaiBumonHojoKamokuZandaka) the journal names, as UF_ZaiFwGetShiwakeTsukiMeisai sorts the vouchers into months (a
+-- department's months that 05-37 lets its user type, UF_ZaiFw2GetBumonNyuryokuMeisai, keep the typed amounts: the
+-- settlement month's vouchers count in the outputs from the journal itself); with
 -- @ModeFlg 1 (054 ZaiFwPjGenkaCalcLogic's project calculation, 007 ZaiFwPjCalcDac.ProjectCalc) also the monthly totals of
 -- each project (KyotsuhiBumon 5) and indirect-cost (6) department and account, one row per month (M_ZaiProjectKamokuZandaka,
 -- month 0, the opening row, kept), and the allocation of each indirect-cost department's change of the month to the
@@ -2910,6 +2945,12 @@ SELECT @JimushoID, @NaibuID, H.KamokuNaibuID, H.HojoNaibuID, Y.KiKbn,
  WHERE H.JimushoID = @JimushoID AND H.NaibuID = @NaibuID
  GROUP BY H.KamokuNaibuID, H.HojoNaibuID, Y.KiKbn, P.KishuZandaka;
 DROP TABLE #HojoKishu;
+SELECT * INTO #BumonNyuryoku
+  FROM (SELECT 1 AS KiKbnN, N1.KamokuNaibuID, N1.HojoNaibuID, N1.BumonNaibuID, N1.Tsukisu, N1.KessanNashi, N1.Kari, N1.Kashi
+          FROM UF_ZaiFw2GetBumonNyuryokuMeisai(@JimushoID, @NaibuID, 1) AS N1
+        UNION ALL
+        SELECT 0, N0.KamokuNaibuID, N0.HojoNaibuID, N0.BumonNaibuID, N0.Tsukisu, N0.KessanNashi, N0.Kari, N0.Kashi
+          FROM UF_ZaiFw2GetBumonNyuryokuMeisai(@JimushoID, @NaibuID, 0) AS N0) AS N;
 DELETE FROM M_ZaiBumonKamokuZandaka WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND KiKbn IN ('0', '1');
 INSERT INTO M_ZaiBumonKamokuZandaka (JimushoID, NaibuID, BumonNaibuID, KamokuNaibuID, KiKbn, KarikataHasseiGaku1KessanNashi, KashikataHasseiGaku1KessanNashi, KarikataHasseiGaku1, KashikataHasseiGaku1, KarikataHasseiGaku2KessanNashi, KashikataHasseiGaku2KessanNashi, KarikataHasseiGaku2, KashikataHasseiGaku2, KarikataHasseiGaku3KessanNashi, KashikataHasseiGaku3KessanNashi, KarikataHasseiGaku3, KashikataHasseiGaku3, KarikataHasseiGaku4KessanNashi, KashikataHasseiGaku4KessanNashi, KarikataHasseiGaku4, KashikataHasseiGaku4, KarikataHasseiGaku5KessanNashi, KashikataHasseiGaku5KessanNashi, KarikataHasseiGaku5, KashikataHasseiGaku5, KarikataHasseiGaku6KessanNashi, KashikataHasseiGaku6KessanNashi, KarikataHasseiGaku6, KashikataHasseiGaku6, KarikataHasseiGaku7KessanNashi, KashikataHasseiGaku7KessanNashi, KarikataHasseiGaku7, KashikataHasseiGaku7, KarikataHasseiGaku8KessanNashi, KashikataHasseiGaku8KessanNashi, KarikataHasseiGaku8, KashikataHasseiGaku8, KarikataHasseiGaku9KessanNashi, KashikataHasseiGaku9KessanNashi, KarikataHasseiGaku9, KashikataHasseiGaku9, KarikataHasseiGaku10KessanNashi, KashikataHasseiGaku10KessanNashi, KarikataHasseiGaku10, KashikataHasseiGaku10, KarikataHasseiGaku11KessanNashi, KashikataHasseiGaku11KessanNashi, KarikataHasseiGaku11, KashikataHasseiGaku11, KarikataHasseiGaku12KessanNashi, KashikataHasseiGaku12KessanNashi, KarikataHasseiGaku12, KashikataHasseiGaku12, KarikataHasseiGaku13KessanNashi, KashikataHasseiGaku13KessanNashi, KarikataHasseiGaku13, KashikataHasseiGaku13, LastUpdateUserID, LastUpdateTime)
 SELECT @JimushoID, @NaibuID, L.BumonNaibuID, L.KamokuNaibuID, CAST(L.KiKbnN AS nvarchar(2)),
@@ -2966,13 +3007,19 @@ SELECT @JimushoID, @NaibuID, L.BumonNaibuID, L.KamokuNaibuID, CAST(L.KiKbnN AS n
            ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND 1 = 1 THEN L.Kari END), 0),
            ISNULL(SUM(CASE WHEN L.Tsukisu = 13 AND 1 = 1 THEN L.Kashi END), 0),
        @UpdateUserID, GETDATE()
-  FROM (SELECT 1 AS KiKbnN, L1.KamokuNaibuID, L1.HojoNaibuID, L1.BumonNaibuID, L1.Tsukisu, L1.KessanNashi, L1.Kari, L1.Kashi
+  FROM (SELECT 1 AS KiKbnN, L1.KamokuNaibuID, L1.HojoNaibuID, L1.BumonNaibuID, L1.Tsukisu, L1.KessanNashi,
+                       CASE WHEN L1.Tsukisu = 13 THEN 0 ELSE L1.Kari END AS Kari, CASE WHEN L1.Tsukisu = 13 THEN 0 ELSE L1.Kashi END AS Kashi
                   FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, 1) AS L1
                 UNION ALL
-                SELECT 0, L0.KamokuNaibuID, L0.HojoNaibuID, L0.BumonNaibuID, L0.Tsukisu, L0.KessanNashi, L0.Kari, L0.Kashi
-                  FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, 0) AS L0) AS L
+                SELECT 0, L0.KamokuNaibuID, L0.HojoNaibuID, L0.BumonNaibuID, L0.Tsukisu, L0.KessanNashi,
+                       CASE WHEN L0.Tsukisu = 13 THEN 0 ELSE L0.Kari END, CASE WHEN L0.Tsukisu = 13 THEN 0 ELSE L0.Kashi END
+                  FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, 0) AS L0
+                UNION ALL
+                SELECT N.KiKbnN, N.KamokuNaibuID, N.HojoNaibuID, N.BumonNaibuID, N.Tsukisu, N.KessanNashi, N.Kari, N.Kashi
+                  FROM #BumonNyuryoku AS N) AS L
  WHERE L.BumonNaibuID IS NOT NULL AND L.BumonNaibuID <> 0
  GROUP BY L.BumonNaibuID, L.KamokuNaibuID, L.KiKbnN;
+DROP TABLE #BumonNyuryoku;
 DELETE FROM M_ZaiBumonHojoKamokuZandaka WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND KiKbn IN ('0', '1');
 INSERT INTO M_ZaiBumonHojoKamokuZandaka (JimushoID, NaibuID, BumonNaibuID, KamokuNaibuID, HojoNaibuID, KiKbn, KarikataHasseiGaku1KessanNashi, KashikataHasseiGaku1KessanNashi, KarikataHasseiGaku1, KashikataHasseiGaku1, KarikataHasseiGaku2KessanNashi, KashikataHasseiGaku2KessanNashi, KarikataHasseiGaku2, KashikataHasseiGaku2, KarikataHasseiGaku3KessanNashi, KashikataHasseiGaku3KessanNashi, KarikataHasseiGaku3, KashikataHasseiGaku3, KarikataHasseiGaku4KessanNashi, KashikataHasseiGaku4KessanNashi, KarikataHasseiGaku4, KashikataHasseiGaku4, KarikataHasseiGaku5KessanNashi, KashikataHasseiGaku5KessanNashi, KarikataHasseiGaku5, KashikataHasseiGaku5, KarikataHasseiGaku6KessanNashi, KashikataHasseiGaku6KessanNashi, KarikataHasseiGaku6, KashikataHasseiGaku6, KarikataHasseiGaku7KessanNashi, KashikataHasseiGaku7KessanNashi, KarikataHasseiGaku7, KashikataHasseiGaku7, KarikataHasseiGaku8KessanNashi, KashikataHasseiGaku8KessanNashi, KarikataHasseiGaku8, KashikataHasseiGaku8, KarikataHasseiGaku9KessanNashi, KashikataHasseiGaku9KessanNashi, KarikataHasseiGaku9, KashikataHasseiGaku9, KarikataHasseiGaku10KessanNashi, KashikataHasseiGaku10KessanNashi, KarikataHasseiGaku10, KashikataHasseiGaku10, KarikataHasseiGaku11KessanNashi, KashikataHasseiGaku11KessanNashi, KarikataHasseiGaku11, KashikataHasseiGaku11, KarikataHasseiGaku12KessanNashi, KashikataHasseiGaku12KessanNashi, KarikataHasseiGaku12, KashikataHasseiGaku12, KarikataHasseiGaku13KessanNashi, KashikataHasseiGaku13KessanNashi, KarikataHasseiGaku13, KashikataHasseiGaku13, LastUpdateUserID, LastUpdateTime)
 SELECT @JimushoID, @NaibuID, L.BumonNaibuID, L.KamokuNaibuID, L.HojoNaibuID, CAST(L.KiKbnN AS nvarchar(2)),
@@ -3307,8 +3354,10 @@ GO
 -- frmZaiSwShiwakeInputBase.8.vb reads the three). The client's last processed month (M_ZaiBasicInfo.SaishuShoriTsukiToki,
 -- SaishuShoriTsukiYokuki, which the menu, the month dialogs and 02-38's upper bound read) becomes the month of its latest
 -- voucher, as 031 ZaiTransferLogic records it at the year's transfer: that month of the year, or 13 and the month of the
--- next year for a voucher after the year's end (019 frmZaiSpTsukiShitei reads 13 with a next-year month so). @HojinKojinKbn
--- and @ProcessKbn are taken and not used.
+-- next year for a voucher after the year's end (019 frmZaiSpTsukiShitei reads 13 with a next-year month so). The stored
+-- balances are then recalculated from the journal (UP_ZaiFw2ZandakaCalc): the department balances
+-- (M_ZaiBumonKamokuZandaka), which 05-37 shows and 05-54 looks for, are kept from the vouchers as they are saved.
+-- @ProcessKbn is taken and not used.
 CREATE PROCEDURE UP_ZaiSwShiwakeWriteKariDBToHonDB
     @JimushoID nvarchar(20),
     @NaibuID int,
@@ -3354,6 +3403,9 @@ UPDATE M_ZaiBasicInfo
                                            AND (SELECT MAX(CAST(D.DenpyoDate AS datetime)) FROM M_ZaiShiwakeDenpyo AS D
                                                  WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0) BETWEEN T.KikanFrom AND T.KikanTo), 0)
  WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID;
+EXEC UP_ZaiFw2ZandakaCalc @JimushoID = @JimushoID, @NaibuID = @NaibuID, @TokiCalcStartTsukisu = 1, @TokiCalcEndTsukisu = 13,
+     @YokukiCalcStartTsukisu = 1, @YokukiCalcEndTsukisu = 3, @TokiBumonStartTsukisu = 1, @YokukiBumonStartTsukisu = 1,
+     @HojinKojinKbn = @HojinKojinKbn, @UpdateUserID = @UpdateUserID;
 SELECT @JimushoID AS JimushoID, @NaibuID AS NaibuID, R.SerialNumber FROM #Restore AS R ORDER BY R.SerialNumber;
 DROP TABLE #Restore;
 GO

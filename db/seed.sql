@@ -1502,6 +1502,13 @@ SELECT K.JimushoID, K.NaibuID, 14, 1, K.KamokuCode, 0, N'0', N'P', N'0', N'0', N
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT K.JimushoID, K.NaibuID, 14, 1, K.KamokuCode, N'1', N'0', K.KamokuNaibuID, K.KamokuCode, K.KamokuCodeChar, 1, N'zai01', N'2026-04-01'
   FROM M_ZaiKanjoKamoku AS K WHERE K.JimushoID = N'0001' AND K.NaibuID = 1 AND K.BSPLKbn = N'P';
+-- each in the slot of its kind on the table's form, whose closing lines stand at 11, 12 and 50 (087 .4.vb:640-720: 11 the
+-- cost of sales, 12 line 6 less line 11, 50 the selling and administrative expenses; .3.vb:161 drops report lines there):
+-- 売上高 at 6, the line 12 subtracts 11 from, 仕入高 above 11 at 7, 支払手数料 after 12 at 13
+UPDATE M_ZaiChohyoOrder SET Renban = CASE Renban WHEN 511 THEN 6 WHEN 611 THEN 7 WHEN 741 THEN 13 ELSE Renban END
+ WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 14;
+UPDATE M_ZaiChohyoInyoKamoku SET GyoRenban = CASE GyoRenban WHEN 511 THEN 6 WHEN 611 THEN 7 WHEN 741 THEN 13 ELSE GyoRenban END
+ WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 14;
 -- the lines of the monthly income statement (report number 13, 026 ZaiKbRengetsuSonnekihyoOutputCreateLogic, 06-41's
 -- 月次損益計算表; its table 1 the sales statement): the form's lines are fixed slots (075
 -- ZaiKbRengetsuSonnekihyoEigyoOutputEdit names the accounts of lines 1-6, 8-14 and 17-45; the logic marks lines 1-7 as
@@ -1701,6 +1708,17 @@ SELECT JimushoID, NaibuID, 1, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn,
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT JimushoID, NaibuID, 1, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime
   FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = N'0001' AND NaibuID = 1 AND ChohyoNumber = 5 AND (HyoKbn <> 3 OR GyoRenban IN (700, 800, 850, 900));
+-- the common-cost allocation of the department outputs (05-51 to 05-55, 087 Zai*OutputCreateLogic): the profit-and-loss
+-- totals used for departments (their BumonShiyoKbn, which 05-51 asks of a total's line as of an account's), and the totals
+-- under whose line the outputs print the allocation, "(内共通費配賦額)" (element RangeKyotsuhiOutput, KamokuKbn '1'): the
+-- allocated expenses' total 販売費及び一般管理費, whose line report 1's profit-and-loss table gets after 支払手数料
+UPDATE M_ZaiGokeiKamoku SET BumonShiyoKbn = 1 WHERE JimushoID = N'0001' AND NaibuID = 1 AND BSPLKbn = N'P';
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeKyotsuhiOutput', N'83', N'1', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+  VALUES (N'0001', 1, 1, 3, 790, 0, N'0', N'P', N'0', N'0', N'0', N'1', N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+SELECT G.JimushoID, G.NaibuID, 1, 3, 790, N'1', N'1', G.GokeiNaibuID, G.GokeiCode, G.GokeiCodeChar, 1, N'zai01', N'2026-04-01'
+  FROM M_ZaiGokeiKamoku AS G WHERE G.JimushoID = N'0001' AND G.NaibuID = 1 AND G.YosoKbn = N'83';
 -- the same lines for report 6, the account-style trial balance on blank paper (046 ZaiGtHakushiShisanhyoOutputCreateLogic
 -- reads report 6 for the trial balance's paper kind ShisanhyoPaperKbn '2', 勘定式(白紙)): the lines of report 5 above
 INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)

@@ -59,10 +59,11 @@ Public Class BBmRengetsuYosanKanriJobTests
     End Sub
 
     ''' <summary>
-    ''' 05-54 配賦額計算書 (mnuBmHaifugakuOutput): a common-cost department (S1) that allocates to a department (A1) as
+    ''' 05-54 配賦額計算書 (mnuBmHaifugakuOutput): a common-cost department (961) that allocates to a department (962) as
     ''' 05-31/05-32 store them, 支払手数料 allocated by basis 1 (配賦率指定) at 100 % as 05-35 stores it (a fraction, 1), and an
-    ''' April voucher of 20,000 on S1 (its balances recalculated as saving a voucher does). April typed, PDF chosen, F9 prints
-    ''' 支払手数料 with S1's own 20,000 and the 20,000 allocated to A1, each at 100 %.
+    ''' April voucher of 20,000 on 961 typed on 02-31 and saved as the screen closes (no balance typed on 05-37: the save keeps
+    ''' the department balances, which 05-54 looks for, from the vouchers). April typed, PDF chosen, F9 prints 支払手数料 with
+    ''' 961's own 20,000 and the 20,000 allocated to 962, each at 100 %.
     ''' </summary>
     <Fact>
     Public Sub AllocationStatementPrintsTheCommonCostAndItsAllocation()
@@ -71,16 +72,19 @@ Public Class BBmRengetsuYosanKanriJobTests
         ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}},
             Sub()
                 Try
-                    Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 99611, 'S1', N'共通部門', '', '1', '0', '0', '0', 1)")
-                    Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 99612, 'A1', N'営業部門', '', '0', '0', '0', '0', 2)")
-                    Db.Exec("INSERT INTO M_ZaiBumonHaifuShukei (JimushoID, NaibuID, BumonNaibuID, HaihusakiBumonNaibuID, BumonCode, KyotsuhiBumon) VALUES ('0001', 1, 99611, 99612, 'S1', '1')")
+                    Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 99611, '961', N'共通部門', '', '1', '0', '0', '0', 1)")
+                    Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 99612, '962', N'営業部門', '', '0', '0', '0', '0', 2)")
+                    Db.Exec("INSERT INTO M_ZaiBumonHaifuShukei (JimushoID, NaibuID, BumonNaibuID, HaihusakiBumonNaibuID, BumonCode, KyotsuhiBumon) VALUES ('0001', 1, 99611, 99612, '961', '1')")
                     Db.Exec("INSERT INTO M_ZaiHaifuKijun (JimushoID, NaibuID, BumonNaibuID, KamokuNaibuID, HaifuKijunCode) VALUES ('0001', 1, 99611, 7, '1')")
                     Db.Exec("INSERT INTO M_ZaiBumonHaifuritsu (JimushoID, NaibuID, BumonNaibuID, KamokuNaibuID, HaihusakiBumonNaibuID, Haifuritsu) VALUES ('0001', 1, 99611, 7, 99612, 1)")
-                    Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 99611, 0, '0', @p0, 7, 99611, 20000, 1, 20000, 20000)", New Date(2026, 4, 12))
-                    Dim user As New Jalnorex.Ixvorio.Framework.Data.UserContextData() With {.JimushoID = "0001", .SubSystemID = "Zai"}
-                    user.User.UserID = "zai01"
-                    user.Komonsaki.NaibuID = 1
-                    Call New Jalnorex.Ixvorio.Zai.Fw2.DataAccess.ZaiFw2ZandakaCalcLogicDac().ZandakaCalc(user, 1, 13, 0, 0, 1, 0)
+                    ' 02-31 on April: No. 96, 4/12, 支払手数料 on department 961 to 現金, 20,000; 確認 (F10), then 終了 (F12) saves it.
+                    job.Run("mnuSwShiwakeInput", Sub(screen)
+                                                     Dim selector = screen.Controls.Find("GetsujiSelector1", True).Single()
+                                                     If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then J02SwJobTests.ClickMonth(screen.Controls.Find("Button1", True).Single())
+                                                     J02SwJobTests.Keyboard(screen, "96~4~12~741~961~111~20000~")
+                                                     BMenuJob.Press(screen, 10)
+                                                     BMenuJob.Press(screen, 12)
+                                                 End Sub)
                     reports = Printed.Reports("ZaiBmHaifugakuOutputEditControl", Sub() job.Run("mnuBmHaifugakuOutput", Sub(screen)
                                                         DirectCast(screen.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
                                                         DirectCast(screen.Controls.Find("uclToOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
@@ -88,7 +92,8 @@ Public Class BBmRengetsuYosanKanriJobTests
                                                         BMenuJob.Press(screen, 9)
                                                     End Sub))
                 Finally
-                    Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99611")
+                    Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND KariBumonNaibuID = 99611")
+                    Db.Exec("DELETE FROM T_ZaiShiwakeDenpyoTemp WHERE JimushoID = '0001' AND NaibuID = 1 AND KariBumonNaibuID = 99611")
                     Db.Exec("DELETE FROM M_ZaiBumonKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID IN (99611, 99612)")
                     Db.Exec("DELETE FROM M_ZaiBumonHaifuHassei WHERE JimushoID = '0001' AND NaibuID = 1 AND KyotsuhiBumonNaibuID = 99611")
                     Db.Exec("DELETE FROM M_ZaiBumonHaifuritsu WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = 99611")
@@ -106,11 +111,54 @@ Public Class BBmRengetsuYosanKanriJobTests
     End Sub
 
     ''' <summary>
+    ''' 05-51 部門別損益計算書 and 05-52 部門別予算管理表 with 配賦額設定 含む (the screens' first choice): a common-cost
+    ''' department (971) that allocates 支払手数料 at 100 % to a department (972), as 05-32/05-35 store them, and an April
+    ''' voucher of 20,000 on 971. April, PDF (05-51: the departments under their parents), F9: the receiving department's
+    ''' 販売費及び一般管理費 holds the 20,000 allocated, printed under it as (内共通費配賦額), and its 営業損益 is lowered by it.
+    ''' </summary>
+    <Theory>
+    <InlineData("mnuBmSonnekiOutput", "ZaiBmSonnekiOutputEditControl", True, "KamokuName: 販売費及び一般管理費\n(?:(?!.*KamokuName).*\n)*?.*RuikeiKingaku2: 20,000\n(?:.*\n)*?.*KamokuName: \(内共通費配賦額\)\n(?:(?!.*KamokuName).*\n)*?.*RuikeiKingaku2: 20,000\n(?:.*\n)*?.*KamokuName: 営業損益\n(?:(?!.*KamokuName).*\n)*?.*RuikeiKingaku2: -20,000\n")>
+    <InlineData("mnuBmYosanKanriOutput", "ZaiBmYosanKanriOutputEditControl", False, "KamokuName: 販売費及び一般管理費\n(?:(?!.*KamokuName).*\n)*?.*TogetsuHassei: 20,000\n(?:.*\n)*?.*KamokuName: \(内共通費配賦額\)\n(?:(?!.*KamokuName).*\n)*?.*TogetsuHassei: 20,000\n(?:.*\n)*?.*KamokuName: 営業損益\n(?:(?!.*KamokuName).*\n)*?.*TogetsuHassei: -20,000\n")>
+    Public Sub AllocationIncludedCountsInTheReceivingDepartmentsTotals(menuID As String, report As String, byParents As Boolean, shown As String)
+        Dim job As New BMenuJob(Function(f) False)
+        Dim reports As String() = Nothing
+        ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}},
+            Sub()
+                Try
+                    Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 99631, '971', N'共通部門', '', '1', '0', '0', '0', 1)")
+                    Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 99632, '972', N'受入部門', '', '0', '0', '0', '0', 2)")
+                    Db.Exec("INSERT INTO M_ZaiBumonHaifuShukei (JimushoID, NaibuID, BumonNaibuID, HaihusakiBumonNaibuID, BumonCode, KyotsuhiBumon) VALUES ('0001', 1, 99631, 99632, '971', '1')")
+                    Db.Exec("INSERT INTO M_ZaiHaifuKijun (JimushoID, NaibuID, BumonNaibuID, KamokuNaibuID, HaifuKijunCode) VALUES ('0001', 1, 99631, 7, '1')")
+                    Db.Exec("INSERT INTO M_ZaiBumonHaifuritsu (JimushoID, NaibuID, BumonNaibuID, KamokuNaibuID, HaihusakiBumonNaibuID, Haifuritsu) VALUES ('0001', 1, 99631, 7, 99632, 1)")
+                    Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 99631, 0, '0', @p0, 7, 99631, 20000, 1, 20000, 20000)", New Date(2026, 4, 12))
+                    reports = Printed.Reports(report, Sub() job.Run(menuID, Sub(screen)
+                                                                               DirectCast(screen.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                                                               DirectCast(screen.Controls.Find("uclToOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                                                               If byParents Then DirectCast(screen.Controls.Find("optBumonHanniSelect1", True).Single(), RadioButton).Checked = True
+                                                                               DirectCast(screen.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                                                               BMenuJob.Press(screen, 9)
+                                                                           End Sub))
+                Finally
+                    Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99631")
+                    Db.Exec("DELETE FROM M_ZaiBumonHaifuritsu WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = 99631")
+                    Db.Exec("DELETE FROM M_ZaiHaifuKijun WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = 99631")
+                    Db.Exec("DELETE FROM M_ZaiBumonHaifuShukei WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = 99631")
+                    Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID IN (99631, 99632)")
+                End Try
+            End Sub)
+        Assert.Empty(job.Errors)
+        Assert.True(reports.Length = 1, String.Join(" | ", job.Messages))
+        Assert.Matches(shown, reports(0).Replace(vbCrLf, vbLf))
+    End Sub
+
+    ''' <summary>
     ''' 05-55 業績評価表 (mnuBmGyosekiHyokaOutput): an aggregation department (G1, kind 2 as 05-33 stores it, level 1) that
-    ''' sums a department (A2, as its 設定 links it) and an April voucher of 6,060 on A2 (its balances recalculated as saving
-    ''' a voucher does). April typed, the screen's first choice (the aggregation departments), PDF chosen: F9 prints G1's page
-    ''' with A2's column and 支払手数料's 6,060 (6 thousand) on its seeded line (report 14); G1's own column, with no figures,
-    ''' is left out as the logic leaves such columns out.
+    ''' sums a department (A2, as its 設定 links it) and April vouchers on A2 (its balances recalculated as saving a voucher
+    ''' does): a sale of 50,000, a purchase of 10,000 and 支払手数料 6,060. April typed, the screen's first choice (the
+    ''' aggregation departments), PDF chosen: F9 prints G1's page with A2's column, each voucher on its seeded line (report 14,
+    ''' in thousands, the output style's unit: 売上高 50 at line 6, 仕入高 10 at 7, 支払手数料 6 at 13) and the form's closing
+    ''' rows with their names: 売上原価 10 (11), 売上総利益 40 (12: line 6 less line 11), 販売費及び一般管理費 6 (50); G1's own
+    ''' column, with no figures, is left out as the logic leaves such columns out.
     ''' </summary>
     <Fact>
     Public Sub PerformanceTablePrintsTheAggregatedDepartmentsVoucher()
@@ -123,6 +171,8 @@ Public Class BBmRengetsuYosanKanriJobTests
                     Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 99622, 'A2', N'第二部門', '', '0', '0', '0', '0', 2)")
                     Db.Exec("INSERT INTO M_ZaiBumonHaifuShukei (JimushoID, NaibuID, BumonNaibuID, HaihusakiBumonNaibuID, BumonCode, KyotsuhiBumon) VALUES ('0001', 1, 99621, 99622, 'G1', '2')")
                     Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 99621, 0, '0', @p0, 7, 99622, 6060, 1, 6060, 6060)", New Date(2026, 4, 12))
+                    Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiBumonNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 99622, 0, '0', @p0, 1, 50000, 5, 99622, 50000, 50000)", New Date(2026, 4, 13))
+                    Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 99623, 0, '0', @p0, 6, 99622, 10000, 1, 10000, 10000)", New Date(2026, 4, 14))
                     Dim user As New Jalnorex.Ixvorio.Framework.Data.UserContextData() With {.JimushoID = "0001", .SubSystemID = "Zai"}
                     user.User.UserID = "zai01"
                     user.Komonsaki.NaibuID = 1
@@ -134,7 +184,7 @@ Public Class BBmRengetsuYosanKanriJobTests
                                                         BMenuJob.Press(screen, 9)
                                                     End Sub))
                 Finally
-                    Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99621")
+                    Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (99621, 99622, 99623)")
                     Db.Exec("DELETE FROM M_ZaiBumonKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID IN (99621, 99622)")
                     Db.Exec("DELETE FROM M_ZaiBumonHaifuShukei WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = 99621")
                     Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID IN (99621, 99622)")
@@ -144,9 +194,15 @@ Public Class BBmRengetsuYosanKanriJobTests
         Assert.True(reports.Length = 1, String.Join(" | ", job.Messages))
         Dim text As String = reports(0)
         Assert.Contains("BumonName(1): 第二部門", text)
-        Assert.Contains("KamokuName(741): 支払手数料", text)
         ' In thousand yen, the output style's unit.
-        Assert.Matches("TogetsuKingaku1\(741\): +6\s", text)
+        For Each line As String() In {({"6", "売上高", "50"}), ({"7", "仕入高", "10"}), ({"13", "支払手数料", "6"})}
+            Assert.Contains("KamokuName(" & line(0) & "): " & line(1), text)
+            Assert.Matches("TogetsuKingaku1\(" & line(0) & "\): +" & line(2) & "\s", text)
+        Next
+        For Each total As String() In {({"11", "売上原価", "10"}), ({"12", "売上総利益", "40"}), ({"50", "販売費及び一般管理費", "6"})}
+            Assert.Contains("Label Midashi(" & total(0) & "): " & total(1), text)
+            Assert.Matches("TogetsuKingaku1\(" & total(0) & "\): +" & total(2) & "\s", text)
+        Next
     End Sub
 
 End Class
