@@ -1437,7 +1437,8 @@ INSERT INTO M_ZaiMenuBarControl (JimushoID, MenuID, MenuName, MenuFlg1, MenuFlg2
 -- client's paper kind ShisanhyoPaperKbn '1', tables HyoKbn 1 assets, 2 liabilities and net assets, 3 profit and loss; it
 -- prints a line for each GyoKbn '0' row with the balance of its account InyoKamokuNaibuID, its debits and credits as
 -- they stand for HasseiHyogenKbn '1' 増減): the plainest layout a user
--- sets up, one line per seeded account in code order (the compound-entry account 999 holds no balance of its own), the
+-- sets up, one line per seeded account in code order (those seeded further down and the compound-entry account 999 get
+-- theirs after their rows below), the
 -- assets table closed by the line of the assets total (GyoKbn '2', total 資産), and in
 -- the liabilities table the line of the liabilities total (GyoKbn '2', total 負債, element id Fusai): the logic marks the
 -- lines of that table before it as liabilities and after it as net assets (.6.vb MakeMeisaiData), there the lines of the
@@ -1663,6 +1664,24 @@ INSERT INTO M_ZaiKanjoKamoku (JimushoID, NaibuID, KamokuNaibuID, ShiyoKbn, Kamok
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'TanaoroshiShisan', N'89', N'1', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'KoteiShisan', N'91', N'1', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'YukeiKoteiShisan', N'92', N'1', N'zai01', N'2026-04-01');
+-- the report lines of the accounts seeded after the lines above (商品, 期首/期末商品棚卸高, 建物), in the plainest form of the
+-- others: one line each, numbered by its code, on the account list (report 0) and the trial balance (report 5; the copies
+-- of its lines below, reports 1, 6 and 8, take them), the cost accounts also on report 1's profit-and-loss table 3, report
+-- 14 and report 13's lines 8 and 10 (the slots named above, before these accounts were seeded); and the compound-entry
+-- account 999 on reports 0 and 5, with the assets (its debit side): the trial balances and the two-period statements take
+-- its line and leave it out while their output style hides the compound account (046 ZaiGtHakushiShisanhyoOutputCreateLogic.3.vb
+-- SetChohyoOrderExData, ZaiGtNikiHikakuShisanhyoOutputCreateLogic ShoriChohyoOrderExData, ShisanhyoFukugokanjoKbn)
+INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+SELECT K.JimushoID, K.NaibuID, C.ChohyoNumber, CASE WHEN K.BSPLKbn = N'B' OR C.ChohyoNumber IN (13, 14) THEN 1 ELSE 3 END,
+       CASE WHEN C.ChohyoNumber <> 13 THEN K.KamokuCode WHEN K.KamokuCode = 621 THEN 8 ELSE 10 END, 0, N'0', N'P', N'0', N'0', N'0',
+       CASE C.ChohyoNumber WHEN 5 THEN N'1' ELSE N'0' END, N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01'
+  FROM M_ZaiKanjoKamoku AS K CROSS JOIN (SELECT 0 AS ChohyoNumber UNION ALL SELECT 5 UNION ALL SELECT 1 UNION ALL SELECT 13 UNION ALL SELECT 14) AS C
+ WHERE K.JimushoID = N'0001' AND K.NaibuID = 1 AND K.KamokuCode IN (141, 211, 621, 631, 999) AND (C.ChohyoNumber IN (0, 5) OR K.BSPLKbn = N'P');
+INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+SELECT K.JimushoID, K.NaibuID, C.ChohyoNumber, CASE WHEN K.BSPLKbn = N'B' OR C.ChohyoNumber IN (13, 14) THEN 1 ELSE 3 END,
+       CASE WHEN C.ChohyoNumber <> 13 THEN K.KamokuCode WHEN K.KamokuCode = 621 THEN 8 ELSE 10 END, N'1', N'0', K.KamokuNaibuID, K.KamokuCode, K.KamokuCodeChar, 1, N'zai01', N'2026-04-01'
+  FROM M_ZaiKanjoKamoku AS K CROSS JOIN (SELECT 0 AS ChohyoNumber UNION ALL SELECT 5 UNION ALL SELECT 1 UNION ALL SELECT 13 UNION ALL SELECT 14) AS C
+ WHERE K.JimushoID = N'0001' AND K.NaibuID = 1 AND K.KamokuCode IN (141, 211, 621, 631, 999) AND (C.ChohyoNumber IN (0, 5) OR K.BSPLKbn = N'P');
 
 -- the same lines for report 1, the statements of the month-by-month and two-period outputs (046 ZaiGtRengetsuTaishaku /
 -- RengetsuSonneki / NikiHikakuShisanhyo OutputCreateLogic read report 1), but the balance-sheet tables only: its
@@ -1685,7 +1704,7 @@ SELECT JimushoID, NaibuID, 6, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKa
 -- the lines of the closing statements (032 ZaiKsCreateChukanKessanBusinessLogic.GetChohyoNumber: report 7 for the seeded
 -- paper kind KessanYoshiShuruiKbn '0'; ZaiKsCreateChukanHikakuBusinessLogic: report 9 for the comparison statements),
 -- tables HyoKbn 1 assets, 2 liabilities, 4 profit and loss, 5 selling and administrative expenses (.5.vb ProcKanjoshiki):
--- one line per seeded account in code order, the compound-entry account 999 left out as in report 5, its name and amount
+-- one line per seeded account in code order, the compound-entry account 999 left out, its name and amount
 -- in the left column (HaichiKbn 'L', the names of ZaiKsConst.HaichiKbn that .6.vb SetZandakLCR and .7.vb CopyNameToNameLR read)
 INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT K.JimushoID, K.NaibuID, C.ChohyoNumber, CASE WHEN K.KamokuCode < 300 THEN 1 WHEN K.KamokuCode < 500 THEN 2 WHEN K.KamokuCode < 700 THEN 4 ELSE 5 END, K.KamokuCode, 0, N'0', N'P', N'0', N'0', N'0', N'0', N'0', N'0', 1, N'L', 0, 0, 0, 1, N'zai01', N'2026-04-01'
@@ -1781,6 +1800,14 @@ INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, 
   VALUES (N'0001', 1, 1, 5, 1, 0, N'0', N'P', N'0', N'0', N'0', N'0', N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
   VALUES (N'0001', 1, 1, 5, 1, N'1', N'0', 25, 811, N'811', 1, N'zai01', N'2026-04-01');
+-- and its lines as every account's (above): on the account list (report 0), on the trial balance (reports 5 and 6, its
+-- profit-and-loss table, the debits and credits as the accounts' there) and on report 14, numbered by its code
+INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+SELECT N'0001', 1, C.ChohyoNumber, C.HyoKbn, 811, 0, N'0', N'P', N'0', N'0', N'0', C.HasseiHyogenKbn, N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01'
+  FROM (SELECT 0 AS ChohyoNumber, 3 AS HyoKbn, N'0' AS HasseiHyogenKbn UNION ALL SELECT 5, 3, N'1' UNION ALL SELECT 6, 3, N'1' UNION ALL SELECT 14, 1, N'0') AS C;
+INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+SELECT N'0001', 1, C.ChohyoNumber, C.HyoKbn, 811, N'1', N'0', 25, 811, N'811', 1, N'zai01', N'2026-04-01'
+  FROM (SELECT 0 AS ChohyoNumber, 3 AS HyoKbn UNION ALL SELECT 5, 3 UNION ALL SELECT 6, 3 UNION ALL SELECT 14, 1) AS C;
 -- the e-Tax accounts of the CSV closing statements (M_ZaiEtaxKanjoKamoku, 032 ZaiKsCSVKessanshoBusinessLogic and 006
 -- frmZaiKsCSVKessanshoMappingInput): the plainest list for industry 10 (一般商工業, the mapping screen's combo), the
 -- balance sheet's categories A.., the income statement's D.., each headed by its InputNumber 0 row (the screen's tree root);

@@ -190,6 +190,39 @@ Public Class J02GtOutputJobTests
         Assert.Equal(1, Regex.Matches(result.Text, " KamokuName: 仕入高\r?$", RegexOptions.Multiline).Count)
     End Sub
 
+    ''' <summary>02-54 to 02-62 with an April closing stock besides the sale (商品 11,000 from 期末商品棚卸高, accounts seeded after
+    ''' the others): each statement prints the line of the account it holds with the amount, and none asks about accounts it
+    ''' leaves out.</summary>
+    <Theory>
+    <InlineData("mnuGtShisanhyoOutput", "ZaiGtHokokushikiShisanhyoOutputEditControl", "uclFromOutputMonthID uclToOutputMonthID", "商品 期末商品棚卸高")>
+    <InlineData("mnuGtNikiHikakuShisanhyoOutput", "ZaiGtNikiHikakuShisanhyoOutputEditControl", "uclFromOutputMonth uclToOutputMonth", "商品 期末商品棚卸高")>
+    <InlineData("mnuGtSeisanhyoOutput", "ZaiGtHokokushikiShisanhyoOutputEditControl", "uclFromOutputMonthID uclToOutputMonthID", "商品 期末商品棚卸高")>
+    <InlineData("mnuGtRengetsuTaishakuOutput", "ZaiGtRengetsuTaishakuOutputEditControl", "uclFromOutputMonth uclToOutputMonth", "商品")>
+    <InlineData("mnuGtRengetsuSonnekiOutput", "ZaiGtRengetsuSonnekiOutputEditControl", "uclFromOutputMonth uclToOutputMonth", "期末商品棚卸高")>
+    <InlineData("mnuGtNikiHikakuTaishakuOutput", "ZaiGtNikiHikakuTaishakuOutputEditControl", "uclFromOutputMonth uclToOutputMonth", "商品")>
+    <InlineData("mnuGtNikiHikakuSonnekiOutput", "ZaiGtNikiHikakuSonnekiOutputEditControl", "uclFromOutputMonth uclToOutputMonth", "期末商品棚卸高")>
+    Public Sub StatementsPrintTheClosingStockOnItsLines(menuID As String, reportClass As String, months As String, names As String)
+        Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
+                          "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
+                          "VALUES ('0001', 1, @p0, 0, '0', 903, @p1, 21, 0, 11000, 11000, 0, 0, '0', '0', 0, '2', 23, 0, 11000, 11000, 0, 0, '0', '0', 0, '2', 11000, N'J02棚卸', 0, 1)",
+                     SerialNumber + 2, New Date(2026, 4, 30))
+                result = Print(menuID, reportClass, months)
+            Finally
+                Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber + 2)
+            End Try
+        End Using
+        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
+        Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
+        Assert.DoesNotContain(result.Messages, Function(m) m.Contains("出力されない科目"))
+        For Each name As String In names.Split(" "c)
+            Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: " & name & "\r?\n(?:\s*\[y=\s*\1 .*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox \w+: 11,000\r?\n"), result.Text)
+        Next
+    End Sub
+
     ''' <summary>
     ''' 02-52 on B5 blank paper without voucher numbers, chosen on its 出力様式 (F6, 用紙の種類 and 伝票番号 出力しない): the
     ''' ledger prints on its B5 second form, 普通預金's line as on A4. The style is put back at the end.

@@ -64,8 +64,8 @@ Public Class M4SpShosaiOutputSetteiJobTests
 
     ''' <summary>
     ''' 13-61, 決算書's 設定 (frmZaiSpChohyobetsuSettei): the report's tables show as tabs; on 3.損益計算書, 611 typed into the
-    ''' second account cell of the line of 741 支払手数料 and the screen closed (its question about the accounts no line holds
-    ''' answered Yes) stores it: 設定 again shows the line with 611 and 741. The stored account is removed at the end.
+    ''' second account cell of the line of 741 支払手数料 and the screen closed stores it, with no question about accounts no line
+    ''' holds (every account has its line): 設定 again shows the line with 611 and 741. The stored account is removed at the end.
     ''' </summary>
     <Fact>
     Public Sub AnAccountPutOnALineShowsAgain()
@@ -114,6 +114,7 @@ Public Class M4SpShosaiOutputSetteiJobTests
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
         Assert.Equal("1.貸借対照表(資産の部)|2.貸借対照表(負債・純資産の部)|3.損益計算書|4.販管費の内訳|5.製造原価報告書", tabs)
         Assert.Equal("仕入高 611 741", shown)
+        Assert.DoesNotContain(job.Messages, Function(m) m.Contains("帳表に出力されない科目"))
     End Sub
 
     ''' <summary>

@@ -122,7 +122,7 @@ Public Class PMsPage01JobTests
     ''' <summary>
     ''' 01-32: the account list shows its columns; the code typed into the head-search box moves to its row; a name typed
     ''' over it is saved by 確認 and shown again when the screen is reopened from the menu, its billing class (請求) kept;
-    ''' F9's print screen prints the account list (PDF) with the new name.
+    ''' F9's print screen prints the account list (PDF) with the new name and every account.
     ''' </summary>
     <Fact>
     Public Sub AccountRenamedIsSavedAndTheListPrinted()
@@ -171,6 +171,10 @@ Public Class PMsPage01JobTests
         Assert.Contains("勘　定　科　目　一　覧　表", text)
         Assert.Contains("売上高", text)
         Assert.Contains("普通預金Ａ", text)
+        ' every account of the client, those seeded after the others and the compound-entry account too
+        For Each code As String In {"141", "211", "621", "631", "811", "999"}
+            Assert.Contains("TextBox KamokuCode: " & code, text)
+        Next
     End Sub
 
     ''' <summary>
