@@ -475,12 +475,14 @@ INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemNa
 -- cash-flow adjustment: the input category of the adjustment-account screen (048 frmZaiCfChoseiKamokuInput takes row 0;
 -- code and name as 048 frmZaiCfChoseiKamokuShosaiSettei.Designer.vb:89/178 show the same box) and the four item kinds of
 -- its sheet (KbnNameID 25, codes '0'-'3' of frmZaiCfChoseiKamokuInput.vb:1803-1817, named as the fields that keep them:
--- inyoKoumoku 引用, inputKoumoku 入力, shukeiKoumoku 集計, checkKoumoku チェック項目)
+-- inyoKoumoku 引用, inputKoumoku 入力, shukeiKoumoku 集計, checkKoumoku チェック項目); their short names, which the lists
+-- print in their narrow 科目区分 column (081 ZaiCfChoseiKamokuOutputCreateLogic and ZaiCfChoseiKakuninHyoOutputCreateLogic read
+-- KbnNameItemName2; 050 ZaiCfChoseiKakuninHyoOutputEdit's field, 0.29 in wide, shows ﾁｪｯｸ): 引用, 入力, 集計, ﾁｪｯｸ
 INSERT INTO M_ZaiCFChoseiInputKbnName (JimushoID, NaibuID, ChoseiInputKbn, ChoseiInputKbnName, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'01', N'現金及び現金同等物の調整', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'25', N'0', N'引用項目', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'25', N'1', N'入力項目', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'25', N'2', N'集計項目', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'25', N'3', N'チェック項目', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'25', N'0', N'引用項目', N'引用', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'25', N'1', N'入力項目', N'入力', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'25', N'2', N'集計項目', N'集計', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, KbnNameItemName2, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'25', N'3', N'チェック項目', N'ﾁｪｯｸ', N'zai01', N'2026-04-01');
 -- the cash-flow account screen's choices (048 frmZaiCfKamokuInput): heading/detail kind KbnNameID 22 (codes '0'-'4' of
 -- 078 ZaiCfConst.MidashiMeisaiKbn*), plus/minus 23 ('0' plus, else minus: frmZaiCfKamokuInput.7.vb:269-285), quote basis 24
 -- ('0'-'4': .7.vb:293-320), identified-account kind 38 ('1'-'3' and the '4' the sheet leaves out: .7.vb:240-258); each

@@ -67,4 +67,30 @@ Public Class M3CfChoseiInputTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' 出力指示 (F9) of 08-32 from its menu button: the print dialog's PDF and 印刷 (F9) print the adjustment check list
+    ''' (ZaiCfChoseiKakuninHyoOutputEdit) with the test's input-kind account and its kind's short name (入力). The account is
+    ''' removed at the end.
+    ''' </summary>
+    <Fact>
+    Public Sub PrintNamesTheAccountsKind()
+        Dim reports As String() = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If Not f.Controls.Find("optPdf", True).Any() Then Return False
+                                    DirectCast(f.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                    BMenuJob.Press(f, 9)
+                                    Return False
+                                End Function)
+        Try
+            Db.Exec("INSERT INTO M_ZaiCFChoseiKamoku (JimushoID, NaibuID, ChoseiInputKbn, ChoseiKamokuNaibuID, DisplayOrder, ChoseiKamokuCode, ChoseiKamokuName, ChoseiKamokuKbn, DeleteKahiKbn, Biko, Kingaku) VALUES ('0001', 1, '01', 9832, 98, '0098', N'M3確認科目', '1', 1, '', 0)")
+            CCfCashFlowOn.Run("1", Sub() reports = Printed.Reports("ZaiCfChoseiKakuninHyoOutputEdit", Sub() job.Run("mnuCfChoseiInput", Sub(screen) BMenuJob.Press(screen, 9))))
+        Finally
+            Db.Exec("DELETE FROM M_ZaiCFChoseiKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChoseiKamokuNaibuID = 9832")
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+        Dim report As String = Assert.Single(reports)
+        Assert.Contains("ChoseiKamokuName: M3確認科目", report)
+        Assert.Contains("ChoseiKamokuKbn: 入力", report)
+    End Sub
+
 End Class

@@ -85,7 +85,7 @@ Public Class M3CfChoseiKamokuInputTests
 
     ''' <summary>
     ''' 出力指示 (F9) of 08-42 from its menu button: the print dialog's PDF and 印刷 (F9) print the adjustment account
-    ''' list (ZaiCfChoseiKamokuOutputEdit, which no part held): the test's account by its category and name.
+    ''' list (ZaiCfChoseiKamokuOutputEdit, which no part held): the test's account by its category, name and kind (入力).
     ''' </summary>
     <Fact>
     Public Sub PrintListsTheAdjustmentAccounts()
@@ -107,6 +107,7 @@ Public Class M3CfChoseiKamokuInputTests
         Assert.Contains("調整科目一覧表", report)
         Assert.Contains("ChoseiInputKbnName: 現金及び現金同等物の調整", report)
         Assert.Contains("ChoseiKamokuName: M3印刷科目", report)
+        Assert.Contains("ChoseiKamokuKbn: 入力", report)
     End Sub
 
 End Class
