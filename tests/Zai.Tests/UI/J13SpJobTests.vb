@@ -80,6 +80,35 @@ Public Class J13SpJobTests
     End Sub
 
     ''' <summary>
+    ''' 13-62 科目体系変更 with 製造原価科目 使用しない (the client's choice) once the balances are calculated (13-35 leaves a
+    ''' balance row of every account, the manufacturing-cost account 811 too): the system chosen and F10 開始 say in words why
+    ''' the change stops.
+    ''' </summary>
+    <Fact>
+    Public Sub StartRefusedForABalanceOfTheManufacturingCostAccountSaysWhy()
+        Dim job As New BMenuJob(Function(f)
+                                    If TypeOf f Is frmZaiFwKamokuTaikeiList Then
+                                        J02SwJobTests.TypeInto(f.Controls.Find("txtNumber", True).Single(), "1")
+                                        DirectCast(f.Controls.Find("btnKakunin", True).Single(), Button).PerformClick()
+                                        Return True
+                                    End If
+                                    Return False
+                                End Function)
+        Try
+            Db.Exec("INSERT INTO M_ZaiKamokuZandaka (JimushoID, NaibuID, KamokuNaibuID, KiKbn, KishuZandaka) VALUES ('0001', 1, 25, '1', 0)")
+            job.Run("mnuSpKamokuTaikeiHenko", Sub(screen)
+                                                  DirectCast(screen.Controls.Find("btnUpdate", True).Single(), Button).PerformClick()
+                                                  Application.DoEvents()
+                                                  BMenuJob.Press(screen, 10)
+                                              End Sub)
+        Finally
+            Db.Exec("DELETE FROM M_ZaiKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 25")
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Contains(job.Messages, Function(m) m.Contains("残高のある製造原価科目があるため、製造原価科目を使用しないにできません。"))
+    End Sub
+
+    ''' <summary>
     ''' 13-38 別顧問先からの摘要情報引用: the branch's number 1002 typed shows its name; with only 連想摘要情報 left checked, F10
     ''' 開始 answered Yes quotes the branch's association summary of 売上高, which 01-34 摘要登録 shows for 511; given the sales
     ''' tax kind 10 and 確認, the line takes the billing kind such lines must hold (2 対象外) and the screen closes.
