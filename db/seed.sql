@@ -759,6 +759,16 @@ INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemNa
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 59, N'7', N'共通賄建家雇人', N'zai01', N'2026-04-01');
 -- the client's basic account system (基本科目体系, 003 frmZaiMsBasicShiwakeInputMonth.vb:101: KbnNameID 65+KamokuTaikeiID, item KamokuTaikeiSubID)
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 66, N'0', N'一般法人', N'zai01', N'2026-04-01');
+-- the kinds of an accounting-data extraction title, which 13-51 (019 frmZaiSpKaikeiDataHyodaiInput.GetKbnName) names by
+-- KbnNameID 70 データ区分, 71 決算仕訳区分, 72 明細合計区分: the codes and words of their choices in 019 frmZaiSpCodeKbnSettei
+-- (its constants and option buttons; 059 ZaiSpKaikeiDataChushutsuBusinessLogic branches on the same codes), 71 keyed by the
+-- stored flag as the list converts it (True '1' 含む)
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES
+       (N'0001', 70, N'0', N'勘定科目', N'zai01', N'2026-04-01'), (N'0001', 70, N'1', N'部門', N'zai01', N'2026-04-01'),
+       (N'0001', 70, N'2', N'補助科目', N'zai01', N'2026-04-01'), (N'0001', 70, N'3', N'資金繰り', N'zai01', N'2026-04-01'),
+       (N'0001', 71, N'0', N'含まない', N'zai01', N'2026-04-01'), (N'0001', 71, N'1', N'含む', N'zai01', N'2026-04-01'),
+       (N'0001', 72, N'0', N'明細のみ', N'zai01', N'2026-04-01'), (N'0001', 72, N'1', N'合計のみ', N'zai01', N'2026-04-01'),
+       (N'0001', 72, N'2', N'明細/合計', N'zai01', N'2026-04-01');
 
 -- the tax-category setting of the account pair every journal check looks up (031 ZaiFw2ShohizeiKbnLogic
 -- IsShiwakeKazeiKbnErrorDBLess2 refuses a voucher whose pair has no row, and GetShiwakeShohizeiKbnDefault takes its

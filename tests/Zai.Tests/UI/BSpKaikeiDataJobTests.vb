@@ -11,7 +11,7 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' box shows its voucher-count popup), F10 answered Yes, its folder dialog cancelled (the popup no longer shows), then F10 typed on the keyboard (the screen has the focus again), answered Yes,
 ''' and the folder dialog OK on the office's export folder (M_FwkFolderSetting ExportFolderPath, set
 ''' by the test to a temp folder): the file is written there with the seeded client's name and accounts.
-''' mnuSpKaikeiDataHyodaiInput (frmZaiSpKaikeiDataHyodaiInput): SF8 on the second line copies the title above;
+''' mnuSpKaikeiDataHyodaiInput (frmZaiSpKaikeiDataHyodaiInput): the title's line names its kinds; SF8 on the second line copies the title above;
 ''' closing the screen saves it: the copy and its detail items are read back. Rows and folders are removed at the end.
 ''' </summary>
 <Collection("Database")>
@@ -72,12 +72,15 @@ Public Class BSpKaikeiDataJobTests
     Public Sub SF8CopiesTheTitleAboveAndClosingSavesIt()
         Dim titles As New List(Of String)()
         Dim items As New Dictionary(Of Integer, Integer)()
+        Dim kinds As String = Nothing
         Dim job As New BMenuJob(Function(f) False)
         Using con As SqlConnection = Connection.Create("Pap05DB")
             con.Open()
             Try
                 job.Run("mnuSpKaikeiDataHyodaiInput", Sub(screen)
-                                                          DirectCast(screen.Controls.Find("dgdKaikeiDataHyodai", True).Single(), JalnorexMultiRowSheetEx).ActivePosition = New GrapeCity.Win.ElTabelle.MPosition(1, 4, 0)
+                                                          Dim list = DirectCast(screen.Controls.Find("dgdKaikeiDataHyodai", True).Single(), JalnorexMultiRowSheetEx)
+                                                          kinds = String.Join(" ", Enumerable.Range(1, 3).Select(Function(c) list(0, c, 0).Text))
+                                                          list.ActivePosition = New GrapeCity.Win.ElTabelle.MPosition(1, 4, 0)
                                                           DirectCast(screen.Controls.Find("uclBaseFunction", True).Single(), JalnorexFunctionControl).PerformFunctionKey(8, True)
                                                       End Sub)
                 Using cmd As New SqlCommand("SELECT SortNumber, SerialNumber, Hyodai FROM M_ZaiKaikeiDataExportShiji WHERE JimushoID = '0001' ORDER BY SortNumber", con)
@@ -100,6 +103,8 @@ Public Class BSpKaikeiDataJobTests
             End Try
         End Using
         Assert.Empty(job.Errors)
+        ' the default title's kinds by their names (データ区分, 決算仕訳区分, 明細合計区分)
+        Assert.Equal("勘定科目 含む 明細/合計", kinds)
         Assert.Equal({"1 1 残高出力用", "2 2 残高出力用"}, titles)
         Assert.Equal(8, items(1))
         Assert.Equal(8, items(2))
