@@ -1714,20 +1714,20 @@ INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, 
 -- the report lines of the accounts seeded after the lines above (商品, 期首/期末商品棚卸高, 建物), in the plainest form of the
 -- others: one line each, numbered by its code, on the account list (report 0) and the trial balance (report 5; the copies
 -- of its lines below, reports 1, 6 and 8, take them), the cost accounts also on report 1's profit-and-loss table 3, report
--- 14 and report 13's lines 8 and 10 (the slots named above, before these accounts were seeded); and the compound-entry
+-- 14 in the slots after 仕入高 above its cost-of-sales line 11 (8 and 9; report 13 names them by id above); and the compound-entry
 -- account 999 on reports 0 and 5, with the assets (its debit side): the trial balances and the two-period statements take
 -- its line and leave it out while their output style hides the compound account (046 ZaiGtHakushiShisanhyoOutputCreateLogic.3.vb
 -- SetChohyoOrderExData, ZaiGtNikiHikakuShisanhyoOutputCreateLogic ShoriChohyoOrderExData, ShisanhyoFukugokanjoKbn)
 INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
-SELECT K.JimushoID, K.NaibuID, C.ChohyoNumber, CASE WHEN K.BSPLKbn = N'B' OR C.ChohyoNumber IN (13, 14) THEN 1 ELSE 3 END,
-       CASE WHEN C.ChohyoNumber <> 13 THEN K.KamokuCode WHEN K.KamokuCode = 621 THEN 8 ELSE 10 END, 0, N'0', N'P', N'0', N'0', N'0',
+SELECT K.JimushoID, K.NaibuID, C.ChohyoNumber, CASE WHEN K.BSPLKbn = N'B' OR C.ChohyoNumber = 14 THEN 1 ELSE 3 END,
+       CASE WHEN C.ChohyoNumber <> 14 THEN K.KamokuCode WHEN K.KamokuCode = 621 THEN 8 ELSE 9 END, 0, N'0', N'P', N'0', N'0', N'0',
        CASE C.ChohyoNumber WHEN 5 THEN N'1' ELSE N'0' END, N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01'
-  FROM M_ZaiKanjoKamoku AS K CROSS JOIN (SELECT 0 AS ChohyoNumber UNION ALL SELECT 5 UNION ALL SELECT 1 UNION ALL SELECT 13 UNION ALL SELECT 14) AS C
+  FROM M_ZaiKanjoKamoku AS K CROSS JOIN (SELECT 0 AS ChohyoNumber UNION ALL SELECT 5 UNION ALL SELECT 1 UNION ALL SELECT 14) AS C
  WHERE K.JimushoID = N'0001' AND K.NaibuID = 1 AND K.KamokuCode IN (141, 211, 621, 631, 999) AND (C.ChohyoNumber IN (0, 5) OR K.BSPLKbn = N'P');
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
-SELECT K.JimushoID, K.NaibuID, C.ChohyoNumber, CASE WHEN K.BSPLKbn = N'B' OR C.ChohyoNumber IN (13, 14) THEN 1 ELSE 3 END,
-       CASE WHEN C.ChohyoNumber <> 13 THEN K.KamokuCode WHEN K.KamokuCode = 621 THEN 8 ELSE 10 END, N'1', N'0', K.KamokuNaibuID, K.KamokuCode, K.KamokuCodeChar, 1, N'zai01', N'2026-04-01'
-  FROM M_ZaiKanjoKamoku AS K CROSS JOIN (SELECT 0 AS ChohyoNumber UNION ALL SELECT 5 UNION ALL SELECT 1 UNION ALL SELECT 13 UNION ALL SELECT 14) AS C
+SELECT K.JimushoID, K.NaibuID, C.ChohyoNumber, CASE WHEN K.BSPLKbn = N'B' OR C.ChohyoNumber = 14 THEN 1 ELSE 3 END,
+       CASE WHEN C.ChohyoNumber <> 14 THEN K.KamokuCode WHEN K.KamokuCode = 621 THEN 8 ELSE 9 END, N'1', N'0', K.KamokuNaibuID, K.KamokuCode, K.KamokuCodeChar, 1, N'zai01', N'2026-04-01'
+  FROM M_ZaiKanjoKamoku AS K CROSS JOIN (SELECT 0 AS ChohyoNumber UNION ALL SELECT 5 UNION ALL SELECT 1 UNION ALL SELECT 14) AS C
  WHERE K.JimushoID = N'0001' AND K.NaibuID = 1 AND K.KamokuCode IN (141, 211, 621, 631, 999) AND (C.ChohyoNumber IN (0, 5) OR K.BSPLKbn = N'P');
 
 -- the same lines for report 1, the statements of the month-by-month and two-period outputs (046 ZaiGtRengetsuTaishaku /
@@ -1859,12 +1859,13 @@ INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, 
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
   VALUES (N'0001', 1, 1, 5, 1, N'1', N'0', 25, 811, N'811', 1, N'zai01', N'2026-04-01');
 -- and its lines as every account's (above): on the account list (report 0), on the trial balance (reports 5 and 6, its
--- profit-and-loss table, the debits and credits as the accounts' there) and on report 14, numbered by its code
+-- profit-and-loss table, the debits and credits as the accounts' there), numbered by its code, and on report 14 in the
+-- last cost slot above line 11 (10)
 INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
-SELECT N'0001', 1, C.ChohyoNumber, C.HyoKbn, 811, 0, N'0', N'P', N'0', N'0', N'0', C.HasseiHyogenKbn, N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01'
+SELECT N'0001', 1, C.ChohyoNumber, C.HyoKbn, CASE C.ChohyoNumber WHEN 14 THEN 10 ELSE 811 END, 0, N'0', N'P', N'0', N'0', N'0', C.HasseiHyogenKbn, N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01'
   FROM (SELECT 0 AS ChohyoNumber, 3 AS HyoKbn, N'0' AS HasseiHyogenKbn UNION ALL SELECT 5, 3, N'1' UNION ALL SELECT 6, 3, N'1' UNION ALL SELECT 14, 1, N'0') AS C;
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
-SELECT N'0001', 1, C.ChohyoNumber, C.HyoKbn, 811, N'1', N'0', 25, 811, N'811', 1, N'zai01', N'2026-04-01'
+SELECT N'0001', 1, C.ChohyoNumber, C.HyoKbn, CASE C.ChohyoNumber WHEN 14 THEN 10 ELSE 811 END, N'1', N'0', 25, 811, N'811', 1, N'zai01', N'2026-04-01'
   FROM (SELECT 0 AS ChohyoNumber, 3 AS HyoKbn UNION ALL SELECT 5, 3 UNION ALL SELECT 6, 3 UNION ALL SELECT 14, 1) AS C;
 -- the e-Tax accounts of the CSV closing statements (M_ZaiEtaxKanjoKamoku, 032 ZaiKsCSVKessanshoBusinessLogic and 006
 -- frmZaiKsCSVKessanshoMappingInput): the plainest list for industry 10 (一般商工業, the mapping screen's combo), the
