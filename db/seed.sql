@@ -451,6 +451,43 @@ INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemNa
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'84', N'11', N'仮受金', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'84', N'13', N'借入金', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'84', N'18', N'地代家賃', N'zai01', N'2026-04-01');
+-- the guides of 13-51's detail screen (019 frmZaiSpKaikeiDataShosaiInput, KbnNameIDData .Added.vb; its Load reads them all and
+-- stops without the month count 15, .5.vb SetGuideTsukisu): the data types per data kind (73 accounts 1-12, 74 departments
+-- 1, 3-11, 13-16, 75 sub-accounts 1-8, 76 cash-flow plan 7-8: .6.vb IsValidInputData), named as 059
+-- ZaiSpKaikeiDataChushutsuBusinessLogic's DataType constants; the month counts (77: 01 the chosen month, 02-14 the fiscal
+-- month code - 1, 15 months 12 and 13, GetNTsukisu / GetWarekiNengetsu); the months back (78: code - 1); the periods (79
+-- five, 80 three, 81 two, 82 the current one: KiKbn 1 当期 upward, .6.vb IsErrorNendoKubun)
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime)
+SELECT N'0001', K.ID, T.ItemID, T.Name, N'zai01', N'2026-04-01'
+  FROM (SELECT N'01' AS ItemID, N'残高' AS Name UNION ALL SELECT N'02', N'期首残高' UNION ALL SELECT N'03', N'借方発生額' UNION ALL SELECT N'04', N'借方累計'
+        UNION ALL SELECT N'05', N'貸方発生額' UNION ALL SELECT N'06', N'貸方累計' UNION ALL SELECT N'07', N'発生額' UNION ALL SELECT N'08', N'発生累計'
+        UNION ALL SELECT N'09', N'月次予算' UNION ALL SELECT N'10', N'年間予算' UNION ALL SELECT N'11', N'累計予算' UNION ALL SELECT N'12', N'固定費比率'
+        UNION ALL SELECT N'13', N'配賦額発生' UNION ALL SELECT N'14', N'配賦額累計' UNION ALL SELECT N'15', N'発生+配賦' UNION ALL SELECT N'16', N'発生累計+配賦累計') AS T
+ CROSS JOIN (SELECT N'73' AS ID UNION ALL SELECT N'74' UNION ALL SELECT N'75' UNION ALL SELECT N'76') AS K
+ WHERE (K.ID = N'73' AND T.ItemID <= N'12') OR (K.ID = N'74' AND T.ItemID NOT IN (N'02', N'12')) OR (K.ID = N'75' AND T.ItemID <= N'08')
+    OR (K.ID = N'76' AND T.ItemID IN (N'07', N'08'));
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES
+       (N'0001', N'77', N'01', N'当月', N'zai01', N'2026-04-01'), (N'0001', N'77', N'02', N'1月目', N'zai01', N'2026-04-01'),
+       (N'0001', N'77', N'03', N'2月目', N'zai01', N'2026-04-01'), (N'0001', N'77', N'04', N'3月目', N'zai01', N'2026-04-01'),
+       (N'0001', N'77', N'05', N'4月目', N'zai01', N'2026-04-01'), (N'0001', N'77', N'06', N'5月目', N'zai01', N'2026-04-01'),
+       (N'0001', N'77', N'07', N'6月目', N'zai01', N'2026-04-01'), (N'0001', N'77', N'08', N'7月目', N'zai01', N'2026-04-01'),
+       (N'0001', N'77', N'09', N'8月目', N'zai01', N'2026-04-01'), (N'0001', N'77', N'10', N'9月目', N'zai01', N'2026-04-01'),
+       (N'0001', N'77', N'11', N'10月目', N'zai01', N'2026-04-01'), (N'0001', N'77', N'12', N'11月目', N'zai01', N'2026-04-01'),
+       (N'0001', N'77', N'13', N'12月目', N'zai01', N'2026-04-01'), (N'0001', N'77', N'14', N'13月目', N'zai01', N'2026-04-01'),
+       (N'0001', N'77', N'15', N'12月目+13月目', N'zai01', N'2026-04-01'),
+       (N'0001', N'78', N'01', N'当月', N'zai01', N'2026-04-01'), (N'0001', N'78', N'02', N'1か月前', N'zai01', N'2026-04-01'),
+       (N'0001', N'78', N'03', N'2か月前', N'zai01', N'2026-04-01'), (N'0001', N'78', N'04', N'3か月前', N'zai01', N'2026-04-01'),
+       (N'0001', N'78', N'05', N'4か月前', N'zai01', N'2026-04-01'), (N'0001', N'78', N'06', N'5か月前', N'zai01', N'2026-04-01'),
+       (N'0001', N'78', N'07', N'6か月前', N'zai01', N'2026-04-01'), (N'0001', N'78', N'08', N'7か月前', N'zai01', N'2026-04-01'),
+       (N'0001', N'78', N'09', N'8か月前', N'zai01', N'2026-04-01'), (N'0001', N'78', N'10', N'9か月前', N'zai01', N'2026-04-01'),
+       (N'0001', N'78', N'11', N'10か月前', N'zai01', N'2026-04-01'), (N'0001', N'78', N'12', N'11か月前', N'zai01', N'2026-04-01'),
+       (N'0001', N'78', N'13', N'12か月前', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime)
+SELECT N'0001', K.ID, T.ItemID, T.Name, N'zai01', N'2026-04-01'
+  FROM (SELECT N'1' AS ItemID, N'当期' AS Name UNION ALL SELECT N'2', N'前期' UNION ALL SELECT N'3', N'前々期' UNION ALL SELECT N'4', N'3期前'
+        UNION ALL SELECT N'5', N'4期前') AS T
+ CROSS JOIN (SELECT N'79' AS ID, N'5' AS LastID UNION ALL SELECT N'80', N'3' UNION ALL SELECT N'81', N'2' UNION ALL SELECT N'82', N'1') AS K
+ WHERE T.ItemID <= K.LastID;
 -- the office's cash-flow plan items of the general business kind (GyoshuKbn '0', which 015 ZaiKbShikinguriInputResultDac
 -- reads for kinds 0, 2 and 3): the rows of 06-32's sheet
 INSERT INTO M_ZaiShikinGuriName (JimushoID, ShikinGuriCode, GyoshuKbn, ShikinGuriName, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'01', N'0', N'売上代金回収', N'zai01', N'2026-04-01');

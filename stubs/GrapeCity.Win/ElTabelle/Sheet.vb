@@ -1905,6 +1905,13 @@ Namespace GrapeCity.Win.ElTabelle
             End Get
         End Property
 
+        ''' <summary>The cell of a record's column in its first row (as MPosition(mRow, column) names it)</summary>
+        Default Public ReadOnly Property Item(ByVal mRow As Integer, ByVal column As Integer) As MCell
+            Get
+                Return Item(mRow, column, 0)
+            End Get
+        End Property
+
         <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
         Public Property ActivePosition As MPosition
             Get
@@ -2192,6 +2199,12 @@ Namespace GrapeCity.Win.ElTabelle
                 Return
             End If
             RaiseEvent CellValueChanged(Me, New MCellValueChangedEventArgs(ToMPosition(row, column)))
+        End Sub
+
+        ''' <summary>A value the caller sets changes the cell as a typed one does (the screens hold their handlers off while they fill a grid)</summary>
+        Friend Overrides Sub OnValueSet(ByVal cell As Cell)
+            If StoringEdit OrElse Edited IsNot Nothing OrElse FindCell(cell.GridRow, cell.GridColumn) IsNot cell Then Return
+            RaiseEvent CellValueChanged(Me, New MCellValueChangedEventArgs(ToMPosition(cell.GridRow, cell.GridColumn)))
         End Sub
 
         Protected Overrides Function OnEditBeginning(row As Integer, column As Integer) As Boolean

@@ -105,6 +105,64 @@ Public Class BSpKaikeiDataJobTests
         Assert.Equal(8, items(2))
     End Sub
 
+    ''' <summary>
+    ''' 13-51: Enter on the first title's 設定 opens its details (its columns, the saved items with their kinds' names); an item typed on
+    ''' the first free line (name, data type 3 借方発生額, period 1, month count 1, months back 1) and 確認 hand it back, and
+    ''' closing 13-51 saves it: 13-52 then writes the item's column, the account's April debits under it.
+    ''' </summary>
+    <Fact>
+    Public Sub DetailItemSetOnTheTitleIsWrittenByTheExtraction()
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "bkaikei" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim headers As String = Nothing, shown As String = Nothing, typed As String = Nothing, written As String() = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 1, 4321, 5, 4321, 4321)", Serial, New Date(2026, 4, 20))
+                Exec(con, "INSERT INTO M_FwkFolderSetting (FolderPath, JimushoID, FolderKey) VALUES (@p0, '0001', 'ExportFolderPath')", folder)
+                job.Run("mnuSpKaikeiDataHyodaiInput", Sub(screen)
+                                                          Dim list = DirectCast(screen.Controls.Find("dgdKaikeiDataHyodai", True).Single(), JalnorexMultiRowSheetEx)
+                                                          Dim before As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
+                                                          BMenuJob.Click(list, 4, 0)
+                                                          U2AcrossScreensTests.KeyToFocused(screen, Keys.Enter)
+                                                          Dim detail As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) Not before.Contains(f) AndAlso f.Visible)
+                                                          If detail Is Nothing Then Return
+                                                          Dim grid = DirectCast(detail.Controls.Find("dgdKaikeiDataShosai", True).Single(), JalnorexMultiRowSheetEx)
+                                                          headers = String.Join(" ", BMenuJob.GridView(grid).Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText))
+                                                          shown = String.Join(" ", Enumerable.Range(0, 10).Select(Function(c) grid(0, c, 0).Text))
+                                                          For Each cell As String() In {({"0", "J13借方"}), ({"2", "3"}), ({"4", "1"}), ({"6", "1"}), ({"8", "1"})}
+                                                              PMsPage01JobTests.TypeInto(grid, 8, CInt(cell(0)), cell(1))
+                                                          Next
+                                                          typed = String.Join(" ", Enumerable.Range(0, 10).Select(Function(c) grid(8, c, 0).Text))
+                                                          DirectCast(detail.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                                          Application.DoEvents()
+                                                          screen.Close()
+                                                          Application.DoEvents()
+                                                          Dim output As Form = job.Open("mnuSpKaikeiDataChushutsu")
+                                                          DirectCast(output.Controls.Find("dgdHyodai", True).Single(), JalnorexMultiRowSheetEx).ActivePosition = New GrapeCity.Win.ElTabelle.MPosition(0, 0, 0)
+                                                          DirectCast(output.Controls.Find("btnTsuika", True).Single(), Button).PerformClick()
+                                                          BMenuJob.Type(output.Controls.Find("txtTsukiAppoint", True).Single(), "4")
+                                                          BMenuJob.Press(output, 10)
+                                                      End Sub)
+                Dim file As String = Path.Combine(folder, "1001", "抽出１.CSV")
+                If IO.File.Exists(file) Then written = IO.File.ReadAllLines(file, Text.Encoding.GetEncoding("shift_jis"))
+            Finally
+                Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", Serial)
+                Exec(con, "DELETE FROM M_FwkFolderSetting WHERE JimushoID = '0001' AND FolderKey = 'ExportFolderPath'")
+                Exec(con, "DELETE FROM M_ZaiKaikeiDataExportShijiShosai WHERE JimushoID = '0001' AND SortNumber > 8")
+                Directory.Delete(folder, True)
+            End Try
+        End Using
+        Assert.True(job.Errors.Count = 0 AndAlso Not job.Messages.Any(Function(m) m.Contains("エラー")), String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+        Assert.Equal("項目名 部門コード No. データ種別 No. 年度区分 No. 月数 No. 前月区分", headers)
+        Assert.Equal("残高  1 残高 1 当期 1 当月 1 当月", shown)
+        Assert.Equal("J13借方  3 借方発生額 1 当期 1 当月 1 当月", typed)
+        Assert.NotNull(written)
+        Assert.EndsWith(""",""J13借方""", written.Single(Function(line) line.StartsWith("""勘定科目名称""")))
+        Assert.Contains("""現金"",111,"""",0,""P"",""B"",4321,0,4321,4321,0,0,4321,4321,4321", written)
+    End Sub
+
     Private Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)
         Using cmd As New SqlCommand(sql, con)
             For i As Integer = 0 To values.Length - 1
