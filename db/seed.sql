@@ -349,6 +349,11 @@ UPDATE M_ZaiOutputStyle SET KbRengetsuSonnekiEigyoOutput = 1, KbRengetsuSonnekiS
 -- year end ('0'), indices on the previous period ('0'), closing entries included; NULL left 026
 -- ZaiKbYoyakuGokiBSPLOutputCreateLogic the four earlier periods unnamed and without amounts
 UPDATE M_ZaiOutputStyle SET KbYoyaku5kiZennnenOutput = N'0', KbYoyaku5kiSuseiKijunNen = N'0', KbYoyaku5kiKessanShiwakeKbn = 1 WHERE JimushoID = N'0001' AND NaibuID = 1;
+-- and the marginal-profit reports' styles as their style pages show them chosen for the empty value (058
+-- frmZaiFw2RengetsuGenkaiRiekiYoshikiSettei, frmZaiFw2GokiHikakuGenkaiRiekiYoshikiSettei: 発生 '0', earlier periods at their
+-- year end '0'); NULL matched neither choice of 026 ZaiKb*GenkaiRiekiOutputCreateLogic, which then read no amount, and the
+-- five-period one, with no data, printed nothing
+UPDATE M_ZaiOutputStyle SET KbRengetsuGenkaiHasseiKbn = N'0', Kb5kiGenkaiHasseiKbn = N'0', Kb5kiGenkaiZennnenOutput = N'0' WHERE JimushoID = N'0001' AND NaibuID = 1;
 -- the closing statements' cover design at the design screen's first choice (058 frmZaiFw2KessanYoshikiDesignSelect, design 0,
 -- which 004 ZaiKsKessanshoHyoshiOutputEditSub prints with no logo picture); NULL made it load the picture 'KsHyoshiP.JPG', in no part
 UPDATE M_ZaiOutputStyle SET KessanshoHyoshiDesignKbn = N'0' WHERE JimushoID = N'0001' AND NaibuID = 1;
@@ -1805,7 +1810,7 @@ INSERT INTO M_ZaiChohyoHyoKbn (JimushoID, ChohyoNumber, HyoKbn, HyoKbnName, Last
 -- which its SelectedTabChanged reads (.3.vb). Named as their logic reads them: 10 (046 ZaiGtEigyoShushihyoOutputCreateLogic)
 -- income and expense tables 1 and 2, the assets and liabilities tables 3 and 4 of its second sheet; 12 (024
 -- ZaiFw2VChohyoOrderExDac, 026 ZaiKb*GenkaiRiekiOutputCreateLogic) and 14 (087 ZaiBmGyosekiHyokaOutputCreateLogic) read their
--- lines by number alone: one table each. Their lines are a user's setting (none seeded)
+-- lines by number alone: one table each (report 12's lines below, 14's above)
 INSERT INTO M_ZaiChohyoHyoKbn (JimushoID, ChohyoNumber, HyoKbn, HyoKbnName, LastUpdateUserID, LastUpdateTime) VALUES
        (N'0001', 10, N'1', N'収入', N'zai01', N'2026-04-01'),
        (N'0001', 10, N'2', N'費用', N'zai01', N'2026-04-01'),
@@ -1813,6 +1818,17 @@ INSERT INTO M_ZaiChohyoHyoKbn (JimushoID, ChohyoNumber, HyoKbn, HyoKbnName, Last
        (N'0001', 10, N'4', N'負債', N'zai01', N'2026-04-01'),
        (N'0001', 12, N'1', N'限界利益推移表', N'zai01', N'2026-04-01'),
        (N'0001', 14, N'1', N'部門別業績評価表', N'zai01', N'2026-04-01');
+-- Report 12's lines, empty: 13-61 puts a user's accounts on a line and makes none (frmZaiSpChohyobetsuSettei.5.vb
+-- SetNaibuZaiChohyoInyoKamokuData copies the line's keys; with no line, Index was outside the bounds of the array). Its
+-- logic (026 ZaiKbRengetsuGenkaiRiekiOutputCreateLogic, ZaiKbGokiHikakuGenkaiRiekiOutputCreateLogic) fixes the slots 1-46:
+-- 2-10 variable costs, from 13 the fixed ones, the others as they occur; it works out 11, 12, 18, 22, 34, 35, 38 and 40-46
+-- itself (SetKobetuKingakuData), so the lines are the slots up to 39 that hold accounts
+INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+SELECT N'0001', 1, 12, 1, T.D * 10 + O.D, 0, N'0', N'P', N'0', N'0', N'0', N'0', N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01'
+  FROM (SELECT 0 AS D UNION ALL SELECT 1 UNION ALL SELECT 2 UNION ALL SELECT 3) AS T
+ CROSS JOIN (SELECT 0 AS D UNION ALL SELECT 1 UNION ALL SELECT 2 UNION ALL SELECT 3 UNION ALL SELECT 4 UNION ALL SELECT 5 UNION ALL SELECT 6
+             UNION ALL SELECT 7 UNION ALL SELECT 8 UNION ALL SELECT 9) AS O
+ WHERE T.D * 10 + O.D BETWEEN 1 AND 39 AND T.D * 10 + O.D NOT IN (11, 12, 18, 22, 34, 35, 38);
 INSERT INTO M_ZaiKanjoKamoku (JimushoID, NaibuID, KamokuNaibuID, ShiyoKbn, KamokuCode, KamokuCodeChar, KamokuName, HyojiName, Furigana, KubunHenkoKbn, YosoKbn, KariKashiKbn, BSPLKbn, TotalHyoKbn, TotalGyoKbn, TotalLevelKbn, TotalSeifuKbn, ShukeisakiNaibuID, BumonShiyoKbn, ProjectShiyoKbn, KazeiKbn, ZeirituKbn, ZeiritsuHenkoKbn, InputKbn, SeikyuKbn, GokeiTenkiKbn, HojoShiyoKbn, SpaceHojoShiyoKbn, HojoNameTenkiKbn, HojoMeisaiOutputKbn, GuideDispKbn, ShuyoChangeKbn, LastUpdateUserID, LastUpdateTime, TokureiName) VALUES (N'0001', 1, 25, N'1', 811, N'811', N'材料仕入高', N'材料仕入高', N'', 0, N'61', N'0', N'P', N'0', 0, 0, N'0', 15, 1, 0, 40, N'5', N'0', N'1', N'1', 0, 0, 0, 0, 0, N'1', 0, N'zai01', N'2026-04-01', N'');
 INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
   VALUES (N'0001', 1, 1, 5, 1, 0, N'0', N'P', N'0', N'0', N'0', N'0', N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01');

@@ -240,6 +240,65 @@ Public Class M4SpShosaiOutputSetteiJobTests
         Assert.Equal(before.Where(Function(line) line(1).ToString() = "2").Count() + 1, underlined)
     End Sub
 
+    ''' <summary>
+    ''' 13-61, 限界利益推移表's 設定 (its lines empty in the seed): 511 typed with Enter into the first account cell of line 1
+    ''' stays, and 閉じる (F12) with its question answered Yes stores it: 設定 again shows 売上高 511 on the line. 06-41 with
+    ''' 月次限界利益分析表 and 5期比較限界利益分析表 ticked on 出力様式 then prints the line with April's sale (110 thousand yen)
+    ''' in each. The stored account and the style's ticks are put back at the end.
+    ''' </summary>
+    <Fact>
+    Public Sub AnAccountPutOnAMarginalProfitLineIsPrinted()
+        Dim typed As String = Nothing, shown As String = Nothing, first As Boolean = True
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiSpChohyobetsuSettei" Then Return False
+                                    Dim sheet As JalnorexSheetEx = DirectCast(f.Controls.Find("shtChohyoInyoKamoku0", True).Single(), JalnorexSheetEx)
+                                    If first Then
+                                        first = False
+                                        Dim view As DataGridView = BMenuJob.GridView(sheet)
+                                        MouseClick(view, view.GetCellDisplayRectangle(4, 0, False))
+                                        Dim keyboard As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.ContainsFocus)
+                                        If keyboard IsNot Nothing Then J02SwJobTests.Keyboard(keyboard, "511~")
+                                        typed = sheet.RowHeaders(0).Caption & " " & sheet(4, 0).Text
+                                        BMenuJob.Press(f, 12)
+                                    Else
+                                        shown = sheet(1, 0).Text & " " & sheet(4, 0).Text
+                                        f.Close()
+                                    End If
+                                    Return True
+                                End Function)
+        Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
+        Try
+            job.Run("mnuSpShosaiOutputSetteiInput", Sub(screen)
+                                                       Dim list As Control = screen.Controls.Find("shtChohyoBetuSetteiInfo", True).Single()
+                                                       BMenuJob.Click(list, 2, 3)
+                                                       BMenuJob.Click(list, 2, 3)
+                                                   End Sub)
+            result = J02GtOutputJobTests.Print("mnuKbKeieiBunsekiOutput", "ZaiKbKeieiBunsekiOutputEdit", "uclFromOutputMonth uclToOutputMonth",
+                                               Sub(screen) BMenuJob.Press(screen, 6),
+                                               Function(f)
+                                                   If f.Name <> "frmZaiFw2PrintStyleInput" Then Return False
+                                                   Dim ticks As Control = f.Controls.Find("shtKeieiBunsekiOutputList", True).Single()
+                                                   BMenuJob.Click(ticks, 1, 5)
+                                                   BMenuJob.Click(ticks, 1, 6)
+                                                   BMenuJob.Press(f, 12)
+                                                   Return True
+                                               End Function)
+        Finally
+            Db.Exec("DELETE FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 12")
+            Db.Exec("UPDATE M_ZaiOutputStyle SET KbRengetsuGenkaiOutputKbn = NULL, Kb5kiGenkaiOutputKbn = NULL WHERE JimushoID = '0001' AND NaibuID = 1")
+        End Try
+        Assert.True(job.Errors.Count = 0 AndAlso Not job.Messages.Any(Function(m) m.Contains("エラー")), String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+        Assert.Equal("1 511", typed)
+        Assert.Equal("売上高 511", shown)
+        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
+        Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
+        ' each form's page (up to the next form) names the line and gives its April amount (the current period's, in 5期)
+        Dim within As String = "(?:(?!\nForm ).)*"
+        For Each form As String() In {({"ZaiKbRengetsuGenkaiRiekiOutputEdit", "Kingaku8"}), ({"ZaiKbGokiHikakuGenkaiRiekiOutputEdit", "Kingaku5"})}
+            Assert.Matches(New Text.RegularExpressions.Regex("Form " & form(0) & within & "KamokuName\(1\):\s+売上高" & within & form(1) & "\(1\):\s+110", Text.RegularExpressions.RegexOptions.Singleline), result.Text)
+        Next
+    End Sub
+
     ''' <summary>A left click in the middle of the area of the control, through its mouse messages</summary>
     Friend Shared Sub MouseClick(ByVal target As Control, ByVal area As System.Drawing.Rectangle)
         Dim at As New IntPtr((area.Y + area.Height \ 2) << 16 Or (area.X + area.Width \ 2))
