@@ -381,13 +381,9 @@ Namespace GrapeCity.Win.ElTabelle
             Return c IsNot Nothing AndAlso c.Value IsNot Nothing AndAlso Not IsDBNull(c.Value) AndAlso CStr(c.Value) <> "" AndAlso CBool(c.Value)
         End Function
 
-        ''' <summary>A check box cell is drawn as a check box: its mark as text in the selection's colours reads the other way (a white ■ on blue looks like □); any other cell's text by PaintText</summary>
+        ''' <summary>A check box cell is drawn as a check box: its mark as text in the selection's colours reads the other way (a white ■ on blue looks like □)</summary>
         Private Sub View_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs) Handles View.CellPainting
-            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
-            If Not TypeOf EditorAt(e.RowIndex, e.ColumnIndex) Is Editors.CheckBoxEditor Then
-                PaintText(e)
-                Return
-            End If
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse Not TypeOf EditorAt(e.RowIndex, e.ColumnIndex) Is Editors.CheckBoxEditor Then Return
             Dim c As Cell = FindCell(e.RowIndex, e.ColumnIndex)
             Dim selected As Boolean = (e.State And DataGridViewElementStates.Selected) <> 0
             Using back As New SolidBrush(If(selected, e.CellStyle.SelectionBackColor, e.CellStyle.BackColor)), line As New Pen(View.GridColor)
@@ -399,29 +395,6 @@ Namespace GrapeCity.Win.ElTabelle
             Dim left As Integer = If(e.CellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter, e.CellBounds.Left + (e.CellBounds.Width - size) \ 2, e.CellBounds.Left + 3)
             Dim state As ButtonState = ButtonState.Flat Or If(IsChecked(c), ButtonState.Checked, ButtonState.Normal) Or If(c IsNot Nothing AndAlso Not c.Enabled, ButtonState.Inactive, ButtonState.Normal)
             ControlPaint.DrawCheckBox(e.Graphics, New Rectangle(left, e.CellBounds.Top + (e.CellBounds.Height - size) \ 2, size, size), state)
-            e.Handled = True
-        End Sub
-
-        ''' <summary>
-        ''' A cell's text (a button cell's as a button): Mono's text cell lays its text out in whole lines only, and a line of
-        ''' the fallback font of Japanese text is taller than a 20-pixel row, so such text showed nothing
-        ''' </summary>
-        Private Sub PaintText(ByVal e As DataGridViewCellPaintingEventArgs)
-            Dim text As String = Convert.ToString(e.FormattedValue)
-            If text = "" OrElse (View.IsCurrentCellInEditMode AndAlso View.CurrentCell.RowIndex = e.RowIndex AndAlso View.CurrentCell.ColumnIndex = e.ColumnIndex) Then Return
-            Dim button As Boolean = TypeOf EditorAt(e.RowIndex, e.ColumnIndex) Is Editors.ButtonEditor
-            Dim selected As Boolean = (e.State And DataGridViewElementStates.Selected) <> 0
-            e.Paint(e.ClipBounds, e.PaintParts And Not DataGridViewPaintParts.ContentForeground)
-            Dim area As New Rectangle(e.CellBounds.X + 1, e.CellBounds.Y + 1, e.CellBounds.Width - 3, e.CellBounds.Height - 3)
-            Dim c As Cell = FindCell(e.RowIndex, e.ColumnIndex)
-            Dim enabled As Boolean = c Is Nothing OrElse c.Enabled
-            If button Then ControlPaint.DrawButton(e.Graphics, area, If(enabled, ButtonState.Normal, ButtonState.Inactive))
-            Dim flags As TextFormatFlags = TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis Or TextFormatFlags.NoPrefix
-            Select Case If(button, DataGridViewContentAlignment.MiddleCenter, e.CellStyle.Alignment)
-                Case DataGridViewContentAlignment.MiddleCenter : flags = flags Or TextFormatFlags.HorizontalCenter
-                Case DataGridViewContentAlignment.MiddleRight : flags = flags Or TextFormatFlags.Right
-            End Select
-            TextRenderer.DrawText(e.Graphics, text, e.CellStyle.Font, area, If(button, If(enabled, SystemColors.ControlText, SystemColors.GrayText), If(selected, e.CellStyle.SelectionForeColor, e.CellStyle.ForeColor)), flags)
             e.Handled = True
         End Sub
 
