@@ -687,7 +687,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Dim ci As ComboItem = TryCast(item, ComboItem)
             If ci Is Nothing Then Return If(item Is Nothing, "", item.ToString())
             Select Case target
-                Case TargetMember.Value : Return If(ci.Value Is Nothing, "", ci.Value.ToString())
+                Case TargetMember.Value, TargetMember.InternalCode : Return If(ci.Value Is Nothing, "", ci.Value.ToString())
                 Case TargetMember.Description : Return If(ci.Description, "")
                 Case Else : Return ci.ToString()
             End Select

@@ -78,4 +78,48 @@ Public Class M3KcSearchPatternSetteiTests
         Assert.Equal("K41高額", listed)
     End Sub
 
+    ''' <summary>
+    ''' 10-41: a pattern saved with its 入力/税率/課税/請求 drop-downs chosen (借方のみ, 10%, 借貸いずれか as offered, 貸方のみ and
+    ''' 適格) opens again from its row's 設定 with each drop-down showing its choice.
+    ''' </summary>
+    <Fact>
+    Public Sub ASavedPatternShowsItsChosenKindsAgain()
+        Dim names As String() = {"cboInputKariKashiKbn", "uclZeiritsuKbn", "cboKazeiKariKashiKbn", "cboSeikyuKariKashiKbn", "cmbSeikyuKbn"}
+        Dim shown As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            job.Run("mnuKcShiwakeErrorCheckShiji", Sub(screen)
+                                                       Dim sheet As Control = screen.Controls.Find("shtSearchPattern", True).Single()
+                                                       BMenuJob.Click(sheet, 2, 0)
+                                                       Dim setting As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "frmZaiKcShiwakeErrorSearchPatternSettei" AndAlso Not f.IsDisposed)
+                                                       If setting Is Nothing Then Return
+                                                       BMenuJob.Type(setting.Controls.Find("txtSearchPatternName", True).Single(), "K41区分")
+                                                       Dim boxes As ComboBox() = names.Select(Function(n) Box(setting, n)).ToArray()
+                                                       boxes(0).SelectedIndex = boxes(0).FindStringExact("借方のみ")
+                                                       boxes(1).SelectedIndex = boxes(1).FindStringExact("5:10.00%")
+                                                       boxes(3).SelectedIndex = boxes(3).FindStringExact("貸方のみ")
+                                                       boxes(4).SelectedIndex = boxes(4).FindStringExact("1 :適格")
+                                                       BMenuJob.Press(setting, 10)
+                                                       DirectCast(setting.ActiveControl, Button).PerformClick()
+                                                       Application.DoEvents()
+                                                       BMenuJob.Click(sheet, 2, 0)
+                                                       setting = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "frmZaiKcShiwakeErrorSearchPatternSettei" AndAlso Not f.IsDisposed)
+                                                       If setting Is Nothing Then Return
+                                                       boxes = names.Select(Function(n) Box(setting, n)).ToArray()
+                                                       shown = String.Join(",", boxes.Select(Function(b) b.Text))
+                                                       setting.Close()
+                                                   End Sub)
+        Finally
+            PMsPage01JobTests.Exec("DELETE FROM M_ZaiShiwakeErrCheck WHERE JimushoID = '0001' AND NaibuID = 1")
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("借方のみ,5:10.00%,借貸いずれか,貸方のみ,1 :適格", shown)
+    End Sub
+
+    ''' <summary>The drop-down named, or the one inside the control named.</summary>
+    Private Shared Function Box(ByVal screen As Form, ByVal name As String) As ComboBox
+        Dim c As Control = screen.Controls.Find(name, True).Single()
+        Return If(TryCast(c, ComboBox), c.Controls.OfType(Of ComboBox)().Single())
+    End Function
+
 End Class
