@@ -5231,8 +5231,10 @@ CREATE TABLE [V_ZaiShiwakeDenpyoOutputBase] (
 -- opens a saved entry from them): a view here, as V_ZaiShiwakeDenpyoInput, with the columns of its typed DataSet
 -- (VZaiShiwakeJishoMeisaiData.Designer.vb). Each line of M_ZaiShiwakeJishoMeisai with its entry's code and names
 -- (M_ZaiShiwakeJisho, single-entry style 0), each side's account code/char/display name/sub-account use, sub-account
--- code/display name and department code/name from those masters, as the screen puts them in a line it confirms; the other
--- derived columns are NULL: how the original view derived them is not in the code.
+-- code/display name and department code/name from those masters, as the screen puts them in a line it confirms, each side's
+-- rate name and invoice kind name (MasterHyojiName, as the entry screen names a line's kind) of the kind's latest period (a
+-- dictionary line has no date), which 01-36's list prints; the other derived columns are NULL: how the original view
+-- derived them is not in the code.
 CREATE VIEW V_ZaiShiwakeJishoMeisai AS
 SELECT M.JimushoID, M.NaibuID, M.JishoID, J.JishoCode, J.TorihikiTekiyoName, J.TorihikiTekiyoNameFurigana, M.MeisaiID,
        M.KariKamokuNaibuID, M.KariHojoNaibuID, M.KariBumonNaibuID, M.KariInputKbn, M.KariZeiritsuKbn, M.KariKazeiKbn, M.KariSeikyuKbn,
@@ -5243,17 +5245,25 @@ SELECT M.JimushoID, M.NaibuID, M.JishoID, J.JishoCode, J.TorihikiTekiyoName, J.T
        RK.HojoShiyoKbn AS KariHojoShiyoKbn, RH.HojoCode AS KariHojoCode, RH.HyojiName AS KariHojoName,
        RB.BumonCode AS KariBumonCode, RB.BumonName AS KariBumonName,
        CAST(NULL AS nvarchar(100)) AS KariInputKbnName1, CAST(NULL AS nvarchar(100)) AS KariInputKbnName2, CAST(NULL AS nvarchar(100)) AS KariInputKbnName3,
-       CAST(NULL AS decimal(9,4)) AS KariZeiritsu, CAST(NULL AS nvarchar(100)) AS KariZeiritsuName, CAST(NULL AS nvarchar(100)) AS KariZeiritsuReplaceName,
+       CAST(NULL AS decimal(9,4)) AS KariZeiritsu,
+       (SELECT TOP 1 Z.ZeiritsuName FROM M_ZaiZeiritsu AS Z WHERE Z.JimushoID = M.JimushoID AND Z.ZeiritsuKbn = M.KariZeiritsuKbn
+         ORDER BY Z.ZeiritsuTekiyoKikanTo DESC) AS KariZeiritsuName, CAST(NULL AS nvarchar(100)) AS KariZeiritsuReplaceName,
        CAST(NULL AS nvarchar(100)) AS KariKazeiKbnName1, CAST(NULL AS nvarchar(100)) AS KariKazeiKbnName2,
-       CAST(NULL AS int) AS KariSeikyuKbnCode, CAST(NULL AS nvarchar(100)) AS KariSeikyuKbnName, CAST(NULL AS nvarchar(100)) AS KariSeikyuKbnName2,
+       CAST(NULL AS int) AS KariSeikyuKbnCode,
+       (SELECT TOP 1 S.MasterHyojiName FROM M_ZaiSeikyuKbnInfo AS S WHERE S.JimushoID = M.JimushoID AND S.SeikyuKbn = M.KariSeikyuKbn
+         ORDER BY S.ToDate DESC) AS KariSeikyuKbnName, CAST(NULL AS nvarchar(100)) AS KariSeikyuKbnName2,
        CAST(NULL AS nvarchar(100)) AS KariSeikyuKbnName3, RK.BumonShiyoKbn AS KariBumonShiyoKbn,
        SK.KamokuCode AS KashiKamokuCode, SK.KamokuCodeChar AS KashiKamokuCodeChar, SK.HyojiName AS KashiKamokuName,
        SK.HojoShiyoKbn AS KashiHojoShiyoKbn, SH.HojoCode AS KashiHojoCode, SH.HyojiName AS KashiHojoName,
        SB.BumonCode AS KashiBumonCode, SB.BumonName AS KashiBumonName,
        CAST(NULL AS nvarchar(100)) AS KashiInputKbnName1, CAST(NULL AS nvarchar(100)) AS KashiInputKbnName2, CAST(NULL AS nvarchar(100)) AS KashiInputKbnName3,
-       CAST(NULL AS decimal(9,4)) AS KashiZeiritsu, CAST(NULL AS nvarchar(100)) AS KashiZeiritsuName, CAST(NULL AS nvarchar(100)) AS KashiZeiritsuReplaceName,
+       CAST(NULL AS decimal(9,4)) AS KashiZeiritsu,
+       (SELECT TOP 1 Z.ZeiritsuName FROM M_ZaiZeiritsu AS Z WHERE Z.JimushoID = M.JimushoID AND Z.ZeiritsuKbn = M.KashiZeiritsuKbn
+         ORDER BY Z.ZeiritsuTekiyoKikanTo DESC) AS KashiZeiritsuName, CAST(NULL AS nvarchar(100)) AS KashiZeiritsuReplaceName,
        CAST(NULL AS nvarchar(100)) AS KashiKazeiKbnName1, CAST(NULL AS nvarchar(100)) AS KashiKazeiKbnName2,
-       CAST(NULL AS int) AS KashiSeikyuKbnCode, CAST(NULL AS nvarchar(100)) AS KashiSeikyuKbnName, CAST(NULL AS nvarchar(100)) AS KashiSeikyuKbnName2,
+       CAST(NULL AS int) AS KashiSeikyuKbnCode,
+       (SELECT TOP 1 S.MasterHyojiName FROM M_ZaiSeikyuKbnInfo AS S WHERE S.JimushoID = M.JimushoID AND S.SeikyuKbn = M.KashiSeikyuKbn
+         ORDER BY S.ToDate DESC) AS KashiSeikyuKbnName, CAST(NULL AS nvarchar(100)) AS KashiSeikyuKbnName2,
        CAST(NULL AS nvarchar(100)) AS KashiSeikyuKbnName3, SK.BumonShiyoKbn AS KashiBumonShiyoKbn,
        CAST(NULL AS nvarchar(2)) AS ShohizeiTorihikiKbn, CAST(NULL AS nvarchar(2)) AS KessanKbn, CAST(NULL AS bit) AS NaibuTorihikiKbn,
        CAST(NULL AS nvarchar(2)) AS InputStyleKbn

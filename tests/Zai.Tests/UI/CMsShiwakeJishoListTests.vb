@@ -99,6 +99,49 @@ Public Class CMsShiwakeJishoListTests
         Assert.Equal("借方=131,科目名=普通預金,貸方=511,科目名=売上高,金額=1,000", listed)
     End Sub
 
+    ''' <summary>
+    ''' 01-36: an entry typed (611 / 131 110,000, the purchase's kinds as its account offers them: taxed at 10%, invoice kind
+    ''' 適格) and saved on closing; the list's F9 prints it with the purchase side's rate and invoice kind.
+    ''' </summary>
+    <Fact>
+    Public Sub ThePrintedLineShowsItsRateAndInvoiceKinds()
+        Dim context = Program.CreateMenu().UserContext
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name = "frmZaiMsShiwakeJishoOutput" Then BMenuJob.Press(f, 9)
+                                    Return False
+                                End Function)
+        Dim reports As String() = Nothing
+        Try
+            reports = Printed.Reports("ZaiMsShiwakeJishoOutputEdit", Sub() job.Run("mnuMsShiwakeJishoList", Sub(frm)
+                                               BMenuJob.Click(frm.Controls.Find("dgdShiwakeJisho", True)(0), 3, 0)
+                                               Dim entry As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "frmZaiMsShiwakeJishoZaimu2Input" AndAlso Not f.IsDisposed)
+                                               If entry Is Nothing Then Return
+                                               For Each typed In {({"txtTorihikiTekiyoName", "JISHO2"}), ({"uclKariKamokuCode", "611"}), ({"uclKashiKamokuCode", "131"}), ({"txtKingaku", "110000"})}
+                                                   Dim field As Control = entry.Controls.Find(typed(0), True)(0)
+                                                   field = If(field.Controls.Find("txtKamokuCode", True).FirstOrDefault(), field)
+                                                   BMenuJob.Type(field, typed(1))
+                                                   GetType(Control).GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(field, New Object() {Keys.Tab})
+                                                   Application.DoEvents()
+                                               Next
+                                               DirectCast(entry.Controls.Find("btnGyoAffirmation", True)(0), Button).PerformClick()
+                                               Application.DoEvents()
+                                               entry.Close()
+                                               Application.DoEvents()
+                                               BMenuJob.Press(If(Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "frmZaiMsShiwakeJishoList" AndAlso Not f.IsDisposed), job.Open("mnuMsShiwakeJishoList")), 9)
+                                           End Sub))
+        Finally
+            For Each j In DirectCast(New ZaiShiwakeJishoDac().SelectInfo(context.JimushoID, context.Komonsaki.NaibuID), ZaiShiwakeJishoData).M_ZaiShiwakeJisho.Cast(Of ZaiShiwakeJishoData.M_ZaiShiwakeJishoRow)().Where(Function(x) x.TorihikiTekiyoName = "JISHO2").ToArray()
+                Call New ZaiShiwakeJishoDac().DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID, 0, j.JishoID)
+                Call New Jalnorex.Ixvorio.Zai.Fw2.DataAccess.ZaiFw2ShiwakeJishoMeisaiDac().DeleteInfoFw2JishoID(context.JimushoID, context.Komonsaki.NaibuID, j.JishoID)
+            Next
+        End Try
+        Assert.Empty(job.Errors)
+        ' The entry's line: the boxes printed after its debit account (the list prints every entry, by code).
+        Dim lines As String() = Assert.Single(reports).Split(ControlChars.Lf).SkipWhile(Function(l) Not l.Contains("] TextBox KariKamokuCode2: 611")).ToArray()
+        Dim onLine = Function(box As String) lines.Select(Function(l) l.TrimEnd(ControlChars.Cr)).First(Function(l) l.Contains("] TextBox " & box & ":")).Split({box & ": "}, StringSplitOptions.None).Last()
+        Assert.Equal("10.00%,適格", String.Join(",", {"KariZeiritsuKbn", "KariSeikyuKbn"}.Select(onLine)))
+    End Sub
+
     ''' <summary>01-36: 設定 on the list's first line opens the entry screen with its whole line in view, up to the last cell (登録番号) and its クリア.</summary>
     <Fact>
     Public Sub TheEntryLineShowsUpToItsLastCell()
