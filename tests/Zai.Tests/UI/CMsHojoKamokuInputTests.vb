@@ -179,6 +179,43 @@ Public Class CMsHojoKamokuInputTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' 01-33 拡張補助 (as above): the 預貯金 grid heads its columns, and the account's name stands under 科目・補助科目名 (and,
+    ''' offered as the bank's name while none is stored, under 金融機関名・支店名).
+    ''' </summary>
+    <Fact>
+    Public Sub ExtendedSubAccountGridShowsItsHeadings()
+        Dim shown As String = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiMsKakuchoHojoInput" Then Return False
+                                    Dim view As DataGridView = BMenuJob.GridView(f.Controls.Find("shtYochokin", True).Single())
+                                    shown = String.Join(",", view.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.HeaderText & If(CStr(view(c.Index, 0).FormattedValue) = "", "", "=" & CStr(view(c.Index, 0).FormattedValue))))
+                                    Return False
+                                End Function)
+        Dim start As Date = Date.Now.AddMinutes(-1)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                Exec(con, "UPDATE M_ZaiBasicInfo SET UchiwakeshoShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1")
+                Exec(con, "INSERT INTO M_ZaiFukaInfoShiyo (JimushoID, NaibuID, ChohyoID, MakeKbn, ChohyoKbn) VALUES ('0001', 1, 1, '1', '1')")
+                Exec(con, "INSERT INTO M_ZaiFukaInfoKamokuSettei (JimushoID, NaibuID, ChohyoKbn, ChohyoID, KamokuNaibuID) VALUES ('0001', 1, '1', 1, @p0)", KamokuNaibuID)
+                job.Run("mnuMsHojoKamokuInput", Sub(screen)
+                                                    ChooseAccount(screen)
+                                                    DirectCast(screen.Controls.Find("btnKakuchoHojo", True).Single(), Button).PerformClick()
+                                                    Application.DoEvents()
+                                                End Sub)
+            Finally
+                Exec(con, "DELETE FROM M_ZaiKakuchoKanjoKus WHERE JimushoID = '0001' AND NaibuID = 1")
+                Exec(con, "DELETE FROM M_ZaiFukaInfoKamokuSettei WHERE JimushoID = '0001' AND NaibuID = 1")
+                Exec(con, "DELETE FROM M_ZaiFukaInfoShiyo WHERE JimushoID = '0001' AND NaibuID = 1")
+                Exec(con, "UPDATE M_ZaiBasicInfo SET UchiwakeshoShiyoKbn = 0 WHERE JimushoID = '0001' AND NaibuID = 1")
+                PutBack(con, start)
+            End Try
+        End Using
+        Assert.Empty(job.Errors)
+        Assert.Equal("コード,科目・補助科目名=普通預金,案内,金融機関名・支店名=普通預金,種類,口座番号,摘要", shown)
+    End Sub
+
     ''' <summary>Puts back account 131 (its tax kinds and sub-account settings as seeded), its sub-accounts and the history rows written since start.</summary>
     Private Shared Sub PutBack(ByVal con As SqlConnection, ByVal start As Date)
         Exec(con, "DELETE FROM M_ZaiHojoZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", KamokuNaibuID)
