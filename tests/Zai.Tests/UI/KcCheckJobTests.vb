@@ -90,6 +90,38 @@ Public Class KcCheckJobTests
     End Sub
 
     ''' <summary>
+    ''' 10-32 after an April purchase (741 20,000, tax 2,000 kept apart, 課税仕入 10%): F3 次へ from the purchases breakdown
+    ''' shows 課税仕入及び課税貨物に係る税額, its list headed by account, rate, kind and the three groups' amounts, the
+    ''' purchase's 20,000 under 課税売上 税抜取引.
+    ''' </summary>
+    <Fact>
+    Public Sub ThePurchasesAndImportsBreakdownShowsItsHeadedColumns()
+        Dim shown As String = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If f.GetType().Name <> "frmZaiKcShohizeiErrorCheckKikanSettei" Then Return False
+                                    DirectCast(f.Controls.Find("uclFromCheckKikan", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                    DirectCast(f.Controls.Find("uclToCheckKikan", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                    DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
+                                    Return True
+                                End Function)
+        Try
+            PMsPage01JobTests.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
+                                   "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
+                                   "VALUES ('0001', 1, 99325, 0, '0', 902, '2026-04-12', 7, 0, 20000, 20000, 0, 2000, '1', '5', 40, '1', 2, 0, 20000, 20000, 0, 0, '0', '0', 0, '2', 20000, N'K10手数料', 0, 1)")
+            job.Run("mnuKcShohizeiUchiwakeCheck", Sub(screen)
+                                                      BMenuJob.Press(screen, 3)
+                                                      Dim view = BMenuJob.GridView(screen.Controls.Find("shtKazeiList", True).OfType(Of Sheet)().First(Function(s) s.Visible))
+                                                      shown = screen.Controls.Find("cboUchiwakehyo", True).Single().Text & ":" & String.Join("|", view.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText & "=" & Convert.ToString(view(c.Index, 0).FormattedValue)))
+                                                  End Sub)
+        Finally
+            PMsPage01JobTests.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99325")
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("課税仕入及び課税貨物に係る税額:勘定科目=支払手数料|コード=741|税率=10%|区分=|課税売上 税抜取引=20,000|税込取引=0|消費税=0|" &
+                     "非課税売上 税抜取引=0|税込取引=0|消費税=0|課・非課 税抜取引=0|税込取引=0|消費税=0", shown)
+    End Sub
+
+    ''' <summary>
     ''' 10-41 仕訳エラーチェック: a pattern as its setting screen stores it (amounts 100,000 to 999,999,999, the rest left as
     ''' the screen clears it), its 実行 clicked in the pattern grid (the cell then shows a tick), 当期 4/1 to 4/30 typed (the end day 30 typed again after a click
     ''' before its digits, which its two-digit box refuses) and F10 開始: the error list shows the
