@@ -6,13 +6,15 @@ Imports GrapeCity.Win.ElTabelle.Editors
 ' same columns): the name, code and rate as text, the amounts from TopActiveMeisaiColumnIndex to Columns.Count - 3
 ' as number cells (Load clones their editors), the account kind and internal ID hidden. The headings are the
 ' words of each column's comment; the tax-excluded and tax-included pairs have two header rows, whose words the code
-' names (it sets the tax-included pair's lower ones again from the data); these columns are the wider ones.
+' names (it sets the tax-included pair's lower ones again from the data); these columns are the wider ones. Both lists
+' are read-only: the code reads no figure back, and a double click or Space on a figure drills down to its vouchers.
 Partial Public Class frmZaiKcShohizeiKeisanUchiwakehyoUserControlBase
 
     ''' <summary>Gives both lists the breakdown's columns and headings (upper and lower header row)</summary>
     Protected Sub LayOutSheets(ByVal upper() As String, ByVal lower() As String)
         For Each sheet As JalnorexSheetEx In {shtKazeiList, shtGokeiList}
             sheet.MaxColumns = upper.Length
+            sheet.EditType = GrapeCity.Win.ElTabelle.EditType.ReadOnly
             For i As Integer = 0 To upper.Length - 1
                 sheet.ColumnHeaders(i, 0).Caption = upper(i)
                 If lower(i) IsNot Nothing Then sheet.ColumnHeaders(i, 1).Caption = lower(i)

@@ -92,11 +92,12 @@ Public Class KcCheckJobTests
     ''' <summary>
     ''' 10-32 after an April purchase (741 20,000, tax 2,000 kept apart, 課税仕入 10%): F3 次へ from the purchases breakdown
     ''' shows 課税仕入及び課税貨物に係る税額, its list headed by account, rate, kind and the three groups' amounts, the
-    ''' purchase's 20,000 under 課税売上 税抜取引.
+    ''' purchase's 20,000 under 課税売上 税抜取引; that cell clicked and Space pressed (the list's drill-down key) opens the
+    ''' journal list with the purchase's voucher, and leaves the figure as it was.
     ''' </summary>
     <Fact>
     Public Sub ThePurchasesAndImportsBreakdownShowsItsHeadedColumns()
-        Dim shown As String = Nothing
+        Dim shown As String = Nothing, drilled As String = Nothing
         Dim job As New BMenuJob(Function(f)
                                     If f.GetType().Name <> "frmZaiKcShohizeiErrorCheckKikanSettei" Then Return False
                                     DirectCast(f.Controls.Find("uclFromCheckKikan", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
@@ -112,6 +113,19 @@ Public Class KcCheckJobTests
                                                       BMenuJob.Press(screen, 3)
                                                       Dim view = BMenuJob.GridView(screen.Controls.Find("shtKazeiList", True).OfType(Of Sheet)().First(Function(s) s.Visible))
                                                       shown = screen.Controls.Find("cboUchiwakehyo", True).Single().Text & ":" & String.Join("|", view.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText & "=" & Convert.ToString(view(c.Index, 0).FormattedValue)))
+                                                      Dim cell = view.GetCellDisplayRectangle(4, 0, False)
+                                                      Dim at As New IntPtr((cell.Y + cell.Height \ 2) << 16 Or (cell.X + cell.Width \ 2))
+                                                      Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                                      For Each m In {Message.Create(view.Handle, &H201, New IntPtr(1), at), Message.Create(view.Handle, &H202, IntPtr.Zero, at),
+                                                                     Message.Create(view.Handle, &H100, New IntPtr(Keys.Space), IntPtr.Zero), Message.Create(view.Handle, &H102, New IntPtr(32), IntPtr.Zero), Message.Create(view.Handle, &H101, New IntPtr(Keys.Space), IntPtr.Zero)}
+                                                          Dim target As Control = If(view.EditingControl, view)
+                                                          m.HWnd = target.Handle
+                                                          If target.PreProcessControlMessage(m) <> PreProcessControlState.MessageProcessed Then wndProc.Invoke(target, {m})
+                                                          Application.DoEvents()
+                                                      Next
+                                                      Dim journal = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "frmZaiSwNikkichoInput")
+                                                      drilled = Convert.ToString(view(4, 0).FormattedValue) & ":" & If(journal Is Nothing, "no journal", String.Join(" ", BMenuJob.GridView(journal.Controls.Find("dgdNikkiChoList", True).Single()).Rows(0).Cells.Cast(Of DataGridViewCell)().Select(Function(c) Convert.ToString(c.FormattedValue)).Where(Function(t) t <> "")))
+                                                      journal?.Close()
                                                   End Sub)
         Finally
             PMsPage01JobTests.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99325")
@@ -119,6 +133,7 @@ Public Class KcCheckJobTests
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
         Assert.Equal("課税仕入及び課税貨物に係る税額:勘定科目=支払手数料|コード=741|税率=10%|区分=|課税売上 税抜取引=20,000|税込取引=0|消費税=0|" &
                      "非課税売上 税抜取引=0|税込取引=0|消費税=0|課・非課 税抜取引=0|税込取引=0|消費税=0", shown)
+        Assert.Equal("20,000:902 4 12 741 支払手数料 課税仕入 131 普通預金 対象外 20,000 K10手数料", drilled)
     End Sub
 
     ''' <summary>
