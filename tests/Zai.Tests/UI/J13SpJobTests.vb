@@ -80,12 +80,16 @@ Public Class J13SpJobTests
     End Sub
 
     ''' <summary>
-    ''' 13-62 科目体系変更 with 製造原価科目 使用しない (the client's choice) once the balances are calculated (13-35 leaves a
-    ''' balance row of every account, the manufacturing-cost account 811 too): the system chosen and F10 開始 say in words why
-    ''' the change stops.
+    ''' 13-62 科目体系変更 with 製造原価科目 使用しない (the client's choice) once the manufacturing-cost account 811 is in use:
+    ''' a balance row (13-35 leaves one of every account) or a voucher on it (as 02-31 stores 811 / 111 5,000): the system
+    ''' chosen and F10 開始 say in words why the change stops.
     ''' </summary>
-    <Fact>
-    Public Sub StartRefusedForABalanceOfTheManufacturingCostAccountSaysWhy()
+    <Theory>
+    <InlineData("INSERT INTO M_ZaiKamokuZandaka (JimushoID, NaibuID, KamokuNaibuID, KiKbn, KishuZandaka) VALUES ('0001', 1, 25, '1', 0)",
+                "DELETE FROM M_ZaiKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 25", "残高のある製造原価科目があるため、製造原価科目を使用しないにできません。")>
+    <InlineData("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 99662, 0, '0', '2026-04-10', 25, 5000, 1, 5000, 5000)",
+                "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99662", "伝票で使用されている製造原価科目があるため、製造原価科目を使用しないにできません。")>
+    Public Sub StartRefusedForTheManufacturingCostAccountInUseSaysWhy(use As String, undo As String, why As String)
         Dim job As New BMenuJob(Function(f)
                                     If TypeOf f Is frmZaiFwKamokuTaikeiList Then
                                         J02SwJobTests.TypeInto(f.Controls.Find("txtNumber", True).Single(), "1")
@@ -95,17 +99,17 @@ Public Class J13SpJobTests
                                     Return False
                                 End Function)
         Try
-            Db.Exec("INSERT INTO M_ZaiKamokuZandaka (JimushoID, NaibuID, KamokuNaibuID, KiKbn, KishuZandaka) VALUES ('0001', 1, 25, '1', 0)")
+            Db.Exec(use)
             job.Run("mnuSpKamokuTaikeiHenko", Sub(screen)
                                                   DirectCast(screen.Controls.Find("btnUpdate", True).Single(), Button).PerformClick()
                                                   Application.DoEvents()
                                                   BMenuJob.Press(screen, 10)
                                               End Sub)
         Finally
-            Db.Exec("DELETE FROM M_ZaiKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 25")
+            Db.Exec(undo)
         End Try
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
-        Assert.Contains(job.Messages, Function(m) m.Contains("残高のある製造原価科目があるため、製造原価科目を使用しないにできません。"))
+        Assert.Contains(job.Messages, Function(m) m.Contains(why))
     End Sub
 
     ''' <summary>
