@@ -30,7 +30,7 @@ Public Class ZaiBmNikiHikakuSonnekiOutputEdit
         Dim customInfo As ZaiBmNikiHikakuSonnekiOutputResultData = CType(Me.OutputInfo.Customize, ZaiBmNikiHikakuSonnekiOutputResultData)
         Dim header As DataRow = customInfo.NikiHikakuSonnekiOutputHeaderDs(customInfo.HairetsuNumber).Tables(0).Rows(0)
         AddHeaderText("txtKomonsakiName", Convert.ToString(header("KomonsakiName")) & "　" & Convert.ToString(header("BumonCode")) & " " & Convert.ToString(header("BumonName")))
-        AddHeaderText("txtKikan", WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD")) & "　（単位：" & Convert.ToString(header("Tanni")) & "）")
+        AddHeaderText("txtKikan", WarekiText(header("TeishutsuGengo"), header("TeishutsuNen"), header("TeishutsuTsuki")) & "分　（" & WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD")) & "）　（単位：" & Convert.ToString(header("Tanni")) & "）")
         Me.DataSource = customInfo.NikiHikakuSonnekiOutputMeisaiDs(customInfo.HairetsuNumber).Tables(0)
     End Sub
 

@@ -41,7 +41,7 @@ Public Class ZaiBmRengetsuOutputEdit
         Dim customInfo As ZaiBmRengetsuOutputResultData = CType(Me.OutputInfo.Customize, ZaiBmRengetsuOutputResultData)
         Dim header As DataRow = customInfo.RengetsuOutputHeaderDs(customInfo.HairetsuNumber).Tables(0).Rows(0)
         AddHeaderText("txtBumonName", Convert.ToString(header("BumonCode")) & " " & Convert.ToString(header("BumonName")) & "　" & Convert.ToString(header("ShoTitle")))
-        AddHeaderText("txtKikan", WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD")) & "　（単位：円）")
+        AddHeaderText("txtKikan", WarekiText(header("TeishutsuGengo"), header("TeishutsuNen"), header("TeishutsuTsuki")) & "分　（" & WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD")) & "）　（単位：円）")
         ' 月の列の見出しはヘッダの各月
         For i As Integer = 1 To 12
             SetColumnCaption("Kingaku" & i, Convert.ToString(header("Tsuki" & i)) & "月")

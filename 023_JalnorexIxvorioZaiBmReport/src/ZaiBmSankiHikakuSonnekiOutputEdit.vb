@@ -29,7 +29,7 @@ Public Class ZaiBmSankiHikakuSonnekiOutputEdit
         Dim customInfo As ZaiBmSankiHikakuSonnekiOutputResultData = CType(Me.OutputInfo.Customize, ZaiBmSankiHikakuSonnekiOutputResultData)
         Dim header As DataRow = customInfo.SankiHikakuSonnekiHeaderDs(customInfo.HairetsuNumber).Tables(0).Rows(0)
         AddHeaderText("txtKomonsakiName", Convert.ToString(header("KomonsakiName")) & "　" & Convert.ToString(header("BumonCode")) & " " & Convert.ToString(header("BumonName")))
-        AddHeaderText("txtKikan", WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD")) & "　（単位：" & Convert.ToString(header("Tanni")) & "）")
+        AddHeaderText("txtKikan", WarekiText(header("TeishutsuGengo"), header("TeishutsuNen"), header("TeishutsuTsuki")) & "分　（" & WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD")) & "）　（単位：" & Convert.ToString(header("Tanni")) & "）")
         SetColumnCaption("ZenzenkiKingaku", Convert.ToString(header("ZenZenkiTitle")))
         SetColumnCaption("ZenkiKingaku", Convert.ToString(header("ZenkiTitle")))
         Me.DataSource = customInfo.SankiHikakuSonnekiMeisaiDs(customInfo.HairetsuNumber).Tables(0)

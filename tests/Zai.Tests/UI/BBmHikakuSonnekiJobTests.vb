@@ -43,6 +43,8 @@ Public Class BBmHikakuSonnekiJobTests
         Assert.Contains("B61部門", text)
         Assert.Contains("支払手数料", text)
         Assert.Contains("6,161", text)
+        ' The header's period: the month printed, in its fiscal year.
+        Assert.Contains("txtKikan: 令和8年4月分　（令和8年4月1日～令和9年3月31日）　（単位：円）", text)
         ' The prior period at its year-end (the style's first choice), 0 before this year.
         Assert.Matches(New System.Text.RegularExpressions.Regex(" " & priorYearEnd & ": 0\r?$", System.Text.RegularExpressions.RegexOptions.Multiline), text)
     End Sub
