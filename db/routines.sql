@@ -1647,7 +1647,10 @@ GO
 
 -- UF_ZaiShGetKamokuShukeihyo: the consumption-tax account summary of the months @FromMonth-@ToMonth (Tsuki) of the year
 -- @KiKbn (as UF_ZaiShGetDenpyoUchiwake), in the columns of C_ZaiShKamokuShukeiMeisai:
--- one row per account in use (M_ZaiKanjoKamoku.ShiyoKbn 1), and per sub-account when @HojoMeisaiKbn is '1' (KamokuKbn '2'),
+-- one row per account in use (M_ZaiKanjoKamoku.ShiyoKbn 1; KamokuKbn '0', all its lines, with or without a sub-account), and
+-- besides per sub-account (KamokuKbn '1', the lines on it) when @HojoMeisaiKbn is '1', or '2' and the account outputs its
+-- sub-accounts (HojoMeisaiOutputKbn, 01-33): 028 ZaiShKamokuShukeihyoOutputCreateLogic totals the '0' rows and names the '1'
+-- rows by their sub-account,
 -- with the period's change of the account (KichuZogengaku: debit - credit for a debit account, credit - debit for a credit
 -- account, as the balances post the journal: UF_ZaiFwGetShiwakeTsukiMeisai, the tax kept apart on 仮受/仮払消費税) and the amounts of its journal lines (UF_ZaiShGetShiwakeZeiMeisai) by tax category: FukazeiTorihiki 0,
 -- YushutsuTorihiki 30-33, HikazeiTorihiki 34-36 and 72, TokuteiKazeiShiire 42-43, 52-53, 62-63, and the taxable sales
@@ -1663,7 +1666,7 @@ AS
 RETURN (
     SELECT K.YosoKbn, K.KamokuNaibuID, L.HojoNaibuID, K.KamokuCode, K.KamokuCodeChar, K.HyojiName,
            ISNULL(H.HojoCode, '') AS HojoCode, ISNULL(H.HyojiName, '') AS HojoHyojiName, K.BSPLKbn,
-           CASE WHEN L.HojoNaibuID = 0 THEN '0' ELSE '2' END AS KamokuKbn,
+           CASE WHEN L.HojoNaibuID = 0 THEN '0' ELSE '1' END AS KamokuKbn,
            CASE WHEN K.KariKashiKbn = '1' THEN -1 ELSE 1 END * ISNULL(P.KariKashiSagaku, 0) AS KichuZogengaku,
            ISNULL(A.FukazeiTorihiki, 0) AS FukazeiTorihiki, ISNULL(A.YushutsuTorihiki, 0) AS YushutsuTorihiki, ISNULL(A.HikazeiTorihiki, 0) AS HikazeiTorihiki, ISNULL(A.TokuteiKazeiShiire, 0) AS TokuteiKazeiShiire, ISNULL(A.KazeiTorihikiTotal, 0) AS KazeiTorihikiTotal, ISNULL(A.KazeiTorihiki3percent, 0) AS KazeiTorihiki3percent, ISNULL(A.KazeiTorihiki4percent, 0) AS KazeiTorihiki4percent, ISNULL(A.KazeiTorihiki6_3percent, 0) AS KazeiTorihiki6_3percent, ISNULL(A.KazeiTorihiki6_24percent, 0) AS KazeiTorihiki6_24percent, ISNULL(A.KazeiTorihiki7_8percent, 0) AS KazeiTorihiki7_8percent, ISNULL(A.KazeiKamotsuTotal, 0) AS KazeiKamotsuTotal, ISNULL(A.KazeiKamotsu3percent, 0) AS KazeiKamotsu3percent, ISNULL(A.KazeiKamotsu4percent, 0) AS KazeiKamotsu4percent, ISNULL(A.KazeiKamotsu6_3percent, 0) AS KazeiKamotsu6_3percent, ISNULL(A.KazeiKamotsu6_24percent, 0) AS KazeiKamotsu6_24percent, ISNULL(A.KazeiKamotsu7_8percent, 0) AS KazeiKamotsu7_8percent, ISNULL(A.KazeiShiireTotal, 0) AS KazeiShiireTotal, ISNULL(A.KazeiShiire3percent, 0) AS KazeiShiire3percent, ISNULL(A.KazeiShiire4percent, 0) AS KazeiShiire4percent, ISNULL(A.KazeiShiire6_3percent, 0) AS KazeiShiire6_3percent, ISNULL(A.KazeiShiire6_24percent, 0) AS KazeiShiire6_24percent, ISNULL(A.KazeiShiire7_8percent, 0) AS KazeiShiire7_8percent, ISNULL(A.TokuteiKazeiShiireTotal, 0) AS TokuteiKazeiShiireTotal, ISNULL(A.TokuteiKazeiShiire6_3percent, 0) AS TokuteiKazeiShiire6_3percent, ISNULL(A.TokuteiKazeiShiire6_24percent, 0) AS TokuteiKazeiShiire6_24percent, ISNULL(A.TokuteiKazeiShiire7_8percent, 0) AS TokuteiKazeiShiire7_8percent,
            CASE WHEN K.KariKashiKbn = '1' THEN '0' ELSE '1' END AS UriageShiireKbn,
@@ -1676,10 +1679,10 @@ RETURN (
             UNION ALL
             SELECT H0.KamokuNaibuID, H0.HojoNaibuID
               FROM M_ZaiHojoKamoku AS H0
-             WHERE H0.JimushoID = @JimushoID AND H0.NaibuID = @NaibuID AND @HojoMeisaiKbn = '1') AS L ON L.KamokuNaibuID = K.KamokuNaibuID
+             WHERE H0.JimushoID = @JimushoID AND H0.NaibuID = @NaibuID AND H0.HojoNaibuID <> 0) AS L ON L.KamokuNaibuID = K.KamokuNaibuID
       LEFT JOIN M_ZaiHojoKamoku AS H ON H.JimushoID = @JimushoID AND H.NaibuID = @NaibuID AND H.KamokuNaibuID = L.KamokuNaibuID
                                     AND H.HojoNaibuID = L.HojoNaibuID
-      LEFT JOIN (SELECT M.KamokuNaibuID, CASE WHEN @HojoMeisaiKbn = '1' THEN ISNULL(M.HojoNaibuID, 0) ELSE 0 END AS HojoNaibuID,
+      LEFT JOIN (SELECT M.KamokuNaibuID, CASE WHEN S.KamokuKbn = '1' THEN M.HojoNaibuID ELSE 0 END AS HojoNaibuID,
                    SUM(CASE WHEN M.KazeiKbn = 0 THEN M.Kingaku ELSE 0 END) AS FukazeiTorihiki,
                    SUM(CASE WHEN M.KazeiKbn BETWEEN 30 AND 33 THEN M.Kingaku ELSE 0 END) AS YushutsuTorihiki,
                    SUM(CASE WHEN M.KazeiKbn IN (34, 35, 36, 72) THEN M.Kingaku ELSE 0 END) AS HikazeiTorihiki,
@@ -1710,17 +1713,20 @@ RETURN (
                        (SELECT F.KikanFrom FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS F WHERE F.KiKbn = CAST(@KiKbn AS int) AND F.Tsuki = @FromMonth),
                        (SELECT T.KikanTo FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS T WHERE T.KiKbn = CAST(@KiKbn AS int) AND T.Tsuki = @ToMonth),
                        CASE WHEN CAST(@KessanShiwakeKbn AS int) = 1 THEN '1' ELSE '0' END, @ErrorSerialNumber) AS M
-             GROUP BY M.KamokuNaibuID, CASE WHEN @HojoMeisaiKbn = '1' THEN ISNULL(M.HojoNaibuID, 0) ELSE 0 END) AS A
+              JOIN (SELECT '0' AS KamokuKbn UNION ALL SELECT '1') AS S ON S.KamokuKbn = '0' OR ISNULL(M.HojoNaibuID, 0) <> 0
+             GROUP BY M.KamokuNaibuID, CASE WHEN S.KamokuKbn = '1' THEN M.HojoNaibuID ELSE 0 END) AS A
         ON A.KamokuNaibuID = L.KamokuNaibuID AND A.HojoNaibuID = L.HojoNaibuID
-      LEFT JOIN (SELECT M.KamokuNaibuID, CASE WHEN @HojoMeisaiKbn = '1' THEN ISNULL(M.HojoNaibuID, 0) ELSE 0 END AS HojoNaibuID, SUM(M.Kari - M.Kashi) AS KariKashiSagaku
+      LEFT JOIN (SELECT M.KamokuNaibuID, CASE WHEN S.KamokuKbn = '1' THEN M.HojoNaibuID ELSE 0 END AS HojoNaibuID, SUM(M.Kari - M.Kashi) AS KariKashiSagaku
               FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, @KiKbn) AS M
               JOIN UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS T ON T.KiKbn = CAST(@KiKbn AS int) AND T.Tsukisu = M.Tsukisu
+              JOIN (SELECT '0' AS KamokuKbn UNION ALL SELECT '1') AS S ON S.KamokuKbn = '0' OR ISNULL(M.HojoNaibuID, 0) <> 0
              WHERE T.KikanFrom >= (SELECT F.KikanFrom FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS F WHERE F.KiKbn = CAST(@KiKbn AS int) AND F.Tsuki = @FromMonth)
                AND T.KikanTo <= (SELECT F.KikanTo FROM UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, @KiKbn) AS F WHERE F.KiKbn = CAST(@KiKbn AS int) AND F.Tsuki = @ToMonth)
                AND (M.KessanNashi = 1 OR CAST(@KessanShiwakeKbn AS int) = 1)
-             GROUP BY M.KamokuNaibuID, CASE WHEN @HojoMeisaiKbn = '1' THEN ISNULL(M.HojoNaibuID, 0) ELSE 0 END) AS P
+             GROUP BY M.KamokuNaibuID, CASE WHEN S.KamokuKbn = '1' THEN M.HojoNaibuID ELSE 0 END) AS P
         ON P.KamokuNaibuID = L.KamokuNaibuID AND P.HojoNaibuID = L.HojoNaibuID
      WHERE K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID AND K.ShiyoKbn = '1'
+       AND (L.HojoNaibuID = 0 OR @HojoMeisaiKbn = '1' OR (@HojoMeisaiKbn = '2' AND K.HojoMeisaiOutputKbn = 1))
 )
 GO
 
