@@ -53,10 +53,10 @@ Public Class ZaiHjRengetsuHasseiZanOutputEdit
         Return If(IsDBNull(tsuki), String.Empty, CStr(tsuki) & "月")
     End Function
 
-    ''' <summary>The account, the period, the kind and the unit the header data holds</summary>
+    ''' <summary>The account, the month printed, the period, the kind and the unit the header data holds</summary>
     Friend Shared Function RengetsuHeaderLine(ByVal data As ZaiHjRengetsuOutputResultData) As String
         With data.NenkanShukeiHeaderDs.C_ZaiRengetsuOutputHeader(0)
-            Return .KamokuCode.ToString() & " " & .KamokuName & "  " & EraDate("自", .FromJigyoNendoGG, .FromJigyoNendoYY, .FromJigyoNendoMM, .FromJigyoNendoDD) & "  " &
+            Return .KamokuCode.ToString() & " " & .KamokuName & "  " & String.Format("{0}{1,2}年{2,2}月分", .TeishutsuGengo, .TeishutsuNen, .TeishutsuTsuki).Replace(" 1年", "元年") & "  " & EraDate("自", .FromJigyoNendoGG, .FromJigyoNendoYY, .FromJigyoNendoMM, .FromJigyoNendoDD) & "  " &
                 EraDate("至", .ToJigyoNendoGG, .ToJigyoNendoYY, .ToJigyoNendoMM, .ToJigyoNendoDD) & "  " & .ShutsuryokuKbn & "  単位 " & .Tanni
         End With
     End Function

@@ -105,7 +105,7 @@ Public Class CHjSubAccountTests
 
     ''' <summary>
     ''' mnuHjRengetsuOutput (type 発生, every sub-account): the account typed, PDF, F9; the sub-account's line of the
-    ''' report carries the voucher in the period's second month.
+    ''' report carries the voucher in the period's second month, the header the month typed (March) in its fiscal year.
     ''' </summary>
     <Fact>
     Public Sub RengetsuPrintsTheSubAccountsMonthAmount()
@@ -117,6 +117,7 @@ Public Class CHjSubAccountTests
                                                                 End Sub)
                                   Assert.Contains("補助得意先", text)
                                   Assert.Contains("54,321", text)
+                                  Assert.Contains("補助9371  令和 9年 3月分  自 令和 8年 4月 1日  至 令和 9年 3月31日", text)
                                   Assert.Empty(Printed.PastTheEdge(text))
                               End Sub)
     End Sub
