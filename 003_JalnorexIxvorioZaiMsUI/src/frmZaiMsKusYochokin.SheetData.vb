@@ -6,12 +6,7 @@ Partial Public Class frmZaiMsKusYochokin
 
     ''' <summary>預貯金シートの7列に見出しと幅を付けて始めます</summary>
     Protected Overrides Sub OnLoad(ByVal e As EventArgs)
-        Dim captions() As String = {"コード", "科目・補助科目名", "案内", "金融機関名・支店名", "種類", "口座番号", "摘要"}
-        Dim widths() As Integer = {60, 160, 50, 200, 90, 120, 220}
-        For i As Integer = 0 To captions.Length - 1
-            Me.shtYochokin.Columns(i).Caption = captions(i)
-            Me.shtYochokin.Columns(i).Width = widths(i)
-        Next
+        frmZaiMsKakuchoHojoInput.LayKusSheet(Me.shtYochokin, {"コード", "科目・補助科目名", "案内", "金融機関名・支店名", "種類", "口座番号", "摘要"}, {60, 160, 50, 200, 90, 120, 220})
         MyBase.OnLoad(e)
     End Sub
 

@@ -180,16 +180,29 @@ Public Class CMsHojoKamokuInputTests
     End Sub
 
     ''' <summary>
-    ''' 01-33 拡張補助 (as above): the 預貯金 grid heads its columns, and the account's name stands under 科目・補助科目名 (and,
-    ''' offered as the bank's name while none is stored, under 金融機関名・支店名).
+    ''' 01-33 拡張補助 (as above) for each statement 01-39 can set on 普通預金, which here has its sub-accounts switched on and
+    ''' one sub-account (001 テスト補助): the statement's grid heads the columns it shows, the sub-account's code and name
+    ''' under コード and 科目・補助科目名 (預貯金 offers the name as the bank's while none is stored, 有価証券 shows its kind 0).
     ''' </summary>
-    <Fact>
-    Public Sub ExtendedSubAccountGridShowsItsHeadings()
+    <Theory>
+    <InlineData(1, "shtYochokin", "案内,金融機関名・支店名=テスト補助,種類,口座番号,摘要")>
+    <InlineData(2, "shtUketoritegata", "案内,支払銀行名・支店名")>
+    <InlineData(3, "shtUrikakekin", "相手先所在地,摘要")>
+    <InlineData(4, "shtKaribaraikin", "相手先所在地,関係")>
+    <InlineData(5, "shtKashitsukekin", "関係,所在地")>
+    <InlineData(6, "shtTanaoroshi", "摘要")>
+    <InlineData(7, "shtYukashoken", "区分=0,摘要")>
+    <InlineData(9, "shtShiharaiTegata", "案内,支払銀行名・支店名")>
+    <InlineData(10, "shtKaikakekin", "相手先所在地,摘要")>
+    <InlineData(11, "shtKariukekin", "相手先所在地,関係")>
+    <InlineData(13, "shtKariirekin", "関係,所在地")>
+    <InlineData(18, "shtChidaiYachin", "物件の所在地,貸主の名称・所在地,支払対象期間(自)・(至),年,月,摘要")>
+    Public Sub ExtendedSubAccountGridShowsItsHeadings(ByVal chohyoID As Integer, ByVal sheetName As String, ByVal columns As String)
         Dim shown As String = Nothing
         Dim job As New BMenuJob(Function(f)
                                     If f.Name <> "frmZaiMsKakuchoHojoInput" Then Return False
-                                    Dim view As DataGridView = BMenuJob.GridView(f.Controls.Find("shtYochokin", True).Single())
-                                    shown = String.Join(",", view.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.HeaderText & If(CStr(view(c.Index, 0).FormattedValue) = "", "", "=" & CStr(view(c.Index, 0).FormattedValue))))
+                                    Dim view As DataGridView = BMenuJob.GridView(f.Controls.Find(sheetName, True).Single())
+                                    shown = String.Join(",", view.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText & If(CStr(view(c.Index, 0).FormattedValue) = "", "", "=" & CStr(view(c.Index, 0).FormattedValue))))
                                     Return False
                                 End Function)
         Dim start As Date = Date.Now.AddMinutes(-1)
@@ -197,8 +210,10 @@ Public Class CMsHojoKamokuInputTests
             con.Open()
             Try
                 Exec(con, "UPDATE M_ZaiBasicInfo SET UchiwakeshoShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1")
-                Exec(con, "INSERT INTO M_ZaiFukaInfoShiyo (JimushoID, NaibuID, ChohyoID, MakeKbn, ChohyoKbn) VALUES ('0001', 1, 1, '1', '1')")
-                Exec(con, "INSERT INTO M_ZaiFukaInfoKamokuSettei (JimushoID, NaibuID, ChohyoKbn, ChohyoID, KamokuNaibuID) VALUES ('0001', 1, '1', 1, @p0)", KamokuNaibuID)
+                Exec(con, "INSERT INTO M_ZaiFukaInfoShiyo (JimushoID, NaibuID, ChohyoID, MakeKbn, ChohyoKbn) VALUES ('0001', 1, @p0, '1', '1')", chohyoID)
+                Exec(con, "INSERT INTO M_ZaiFukaInfoKamokuSettei (JimushoID, NaibuID, ChohyoKbn, ChohyoID, KamokuNaibuID) VALUES ('0001', 1, '1', @p0, @p1)", chohyoID, KamokuNaibuID)
+                Exec(con, "UPDATE M_ZaiKanjoKamoku SET HojoShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", KamokuNaibuID)
+                Exec(con, "INSERT INTO M_ZaiHojoKamoku (JimushoID, NaibuID, KamokuNaibuID, HojoCode, HojoNaibuID, HojoName, HyojiName, KazeiKbn, ZeirituKbn, ZeiritsuHenkoKbn, InputKbn, SeikyuKbn, DeleteKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, @p0, '001', 1, N'テスト補助', N'テスト補助', 0, '0', '0', '0', '2', 0, 'zai01', '2026-04-01')", KamokuNaibuID)
                 job.Run("mnuMsHojoKamokuInput", Sub(screen)
                                                     ChooseAccount(screen)
                                                     DirectCast(screen.Controls.Find("btnKakuchoHojo", True).Single(), Button).PerformClick()
@@ -206,6 +221,7 @@ Public Class CMsHojoKamokuInputTests
                                                 End Sub)
             Finally
                 Exec(con, "DELETE FROM M_ZaiKakuchoKanjoKus WHERE JimushoID = '0001' AND NaibuID = 1")
+                Exec(con, "DELETE FROM M_ZaiKakuchoHojoKus WHERE JimushoID = '0001' AND NaibuID = 1")
                 Exec(con, "DELETE FROM M_ZaiFukaInfoKamokuSettei WHERE JimushoID = '0001' AND NaibuID = 1")
                 Exec(con, "DELETE FROM M_ZaiFukaInfoShiyo WHERE JimushoID = '0001' AND NaibuID = 1")
                 Exec(con, "UPDATE M_ZaiBasicInfo SET UchiwakeshoShiyoKbn = 0 WHERE JimushoID = '0001' AND NaibuID = 1")
@@ -213,7 +229,7 @@ Public Class CMsHojoKamokuInputTests
             End Try
         End Using
         Assert.Empty(job.Errors)
-        Assert.Equal("コード,科目・補助科目名=普通預金,案内,金融機関名・支店名=普通預金,種類,口座番号,摘要", shown)
+        Assert.Equal("コード=001,科目・補助科目名=テスト補助," & columns, shown)
     End Sub
 
     ''' <summary>Puts back account 131 (its tax kinds and sub-account settings as seeded), its sub-accounts and the history rows written since start.</summary>
