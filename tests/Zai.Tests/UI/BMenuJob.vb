@@ -78,6 +78,8 @@ Friend Class BMenuJob
                                  End If
                              Next
                              screens.Clear()
+                             ' The menu's close aborts its fintech thread; a reachability check still under way logs that abort.
+                             Trace.Listeners.Remove(listener)
                              ' As MenuJobTests.MenuThread.CloseMenu: a menu that still counts a screen as open only hides itself.
                              If Not menu.IsDisposed Then menu.Close()
                              If Not menu.IsDisposed Then
@@ -88,7 +90,6 @@ Friend Class BMenuJob
                              timer.Stop()
                              RemoveHandler Application.Idle, AddressOf AnswerAll
                              If closer IsNot Nothing Then closer.Enabled = True
-                             Trace.Listeners.Remove(listener)
                              RemoveHandler Application.ThreadException, onError
                          End Try
                      End Sub)
