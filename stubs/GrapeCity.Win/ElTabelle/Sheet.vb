@@ -957,6 +957,11 @@ Namespace GrapeCity.Win.ElTabelle
             RefreshView()
         End Sub
 
+        ''' <summary>A cell a merged range covers, past its first cell, is not entered by a move between cells</summary>
+        Friend Overrides Function CanEnter(ByVal row As Integer, ByVal column As Integer) As Boolean
+            Return MyBase.CanEnter(row, column) AndAlso Not m_MergedRanges.Any(Function(m) m.LeftColumn <= column AndAlso column <= m.RightColumn AndAlso m.TopRow <= row AndAlso row <= m.BottomRow AndAlso (m.LeftColumn <> column OrElse m.TopRow <> row))
+        End Function
+
         ''' <summary>Paints each cell of a merged one-row range as its part of one cell that shows the range's first cell</summary>
         Private Sub PaintMerged(ByVal sender As Object, ByVal e As DataGridViewCellPaintingEventArgs)
             If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
@@ -1182,8 +1187,11 @@ Namespace GrapeCity.Win.ElTabelle
 
         ''' <summary>Copies the range's cells to the block starting at the destination: values, with
         ''' ValueAttributesAndLayout also editor, colours, lock and alignment; All carries those cell settings alone
-        ''' (05-31's 行挿入 lays the settings of the row below onto its new blank row, then locks that row as blank)</summary>
+        ''' (05-31's 行挿入 lays the settings of the row below onto its new blank row, then locks that row as blank); OnlySheetData and Paste
+        ''' also carry the merged ranges within the source (003's 受取手形/支払手形 lay their two-row template onto each sub-account's
+        ''' pair of rows)</summary>
         Public Sub Copy(ByVal source As Range, ByVal destination As Position, Optional ByVal mode As DataTransferMode = DataTransferMode.Data)
+            Dim withLayout As Boolean = (mode = DataTransferMode.OnlySheetData OrElse mode = DataTransferMode.Paste)
             Dim withStyle As Boolean = (mode = DataTransferMode.All OrElse mode = DataTransferMode.ValueAttributesAndLayout)
             Dim values As New List(Of Tuple(Of Integer, Integer, Cell))()
             For r As Integer = source.TopRow To Math.Min(source.BottomRow, m_MaxRows - 1)
@@ -1204,6 +1212,11 @@ Namespace GrapeCity.Win.ElTabelle
                     dst.Font = src.Font : dst.ImeMode = src.ImeMode : dst.Border = src.Border
                 End If
             Next
+            If withLayout Then
+                For Each m As Range In m_MergedRanges.Where(Function(x) x.LeftColumn >= source.LeftColumn AndAlso x.TopRow >= source.TopRow AndAlso x.RightColumn <= source.RightColumn AndAlso x.BottomRow <= source.BottomRow).ToList()
+                    m_MergedRanges.Add(New Range(m.LeftColumn - source.LeftColumn + destination.Column, m.TopRow - source.TopRow + destination.Row, m.RightColumn - source.LeftColumn + destination.Column, m.BottomRow - source.TopRow + destination.Row))
+                Next
+            End If
             RefreshView()
         End Sub
 

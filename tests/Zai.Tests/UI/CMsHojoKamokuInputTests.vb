@@ -205,6 +205,69 @@ Public Class CMsHojoKamokuInputTests
                                     shown = String.Join(",", view.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText & If(CStr(view(c.Index, 0).FormattedValue) = "", "", "=" & CStr(view(c.Index, 0).FormattedValue))))
                                     Return False
                                 End Function)
+        OnStatement(chohyoID, 1, Sub()
+                                     job.Run("mnuMsHojoKamokuInput", Sub(screen)
+                                                                         ChooseAccount(screen)
+                                                                         DirectCast(screen.Controls.Find("btnKakuchoHojo", True).Single(), Button).PerformClick()
+                                                                         Application.DoEvents()
+                                                                     End Sub)
+                                 End Sub)
+        Assert.Empty(job.Errors)
+        Assert.Equal("コード=001,科目・補助科目名=テスト補助," & columns, shown)
+    End Sub
+
+    ''' <summary>
+    ''' 01-33 拡張補助 (as above) on 受取手形 and 支払手形, 普通預金 with two sub-accounts: on each, from its 案内 the keys a user
+    ''' types, Enter, the bank, Enter, the branch below it, Enter; 閉じる, 01-33's 終了. Opened again, the grid shows the names
+    ''' under 支払銀行名・支店名, bank over branch, and 出力指示 prints them under that heading (G5) of the workbook.
+    ''' </summary>
+    <Theory>
+    <InlineData(2, "shtUketoritegata")>
+    <InlineData(9, "shtShiharaiTegata")>
+    Public Sub BankAndBranchTypedAreKeptAndPrinted(ByVal chohyoID As Integer, ByVal sheetName As String)
+        Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "ReportPrint")
+        IO.Directory.CreateDirectory(dir)
+        Dim before As String() = IO.Directory.GetFiles(dir)
+        Dim typed As Boolean, shown As String = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name = "frmZaiMsKakuchoHojoOutput" Then BMenuJob.Press(f, 9)
+                                    If f.Name <> "frmZaiMsKakuchoHojoInput" Then Return False
+                                    If typed Then
+                                        Dim view As DataGridView = BMenuJob.GridView(f.Controls.Find(sheetName, True).Single())
+                                        shown = view.Columns(3).HeaderText & "=" & String.Join("/", Enumerable.Range(0, view.RowCount).Select(Function(r) CStr(view(3, r).FormattedValue)))
+                                        BMenuJob.Press(f, 9)
+                                        Return False
+                                    End If
+                                    typed = True
+                                    Keyboard(f, "~MIZUHO~SHINJUKU~~MUFG~UMEDA~")
+                                    BMenuJob.Press(f, 12)
+                                    Return True
+                                End Function)
+        OnStatement(chohyoID, 2, Sub()
+                                     For i As Integer = 1 To 2
+                                         job.Run("mnuMsHojoKamokuInput", Sub(screen)
+                                                                             ChooseAccount(screen)
+                                                                             DirectCast(screen.Controls.Find("btnKakuchoHojo", True).Single(), Button).PerformClick()
+                                                                             Application.DoEvents()
+                                                                             BMenuJob.Press(screen, 12)
+                                                                         End Sub)
+                                     Next
+                                 End Sub)
+        Assert.Empty(job.Errors)
+        Assert.Equal("支払銀行名・支店名=MIZUHO/SHINJUKU/MUFG/UMEDA", shown)
+        Dim book As String = IO.Directory.GetFiles(dir, "ZaiMsKakuchoHojoOutputEdit-*.xlsx").Except(before).SingleOrDefault()
+        Assert.True(book IsNot Nothing, "no workbook was written: " & String.Join(" | ", job.Messages))
+        Using xls As New ExcelCreator.XlsCreator()
+            xls.ReadBook(book)
+            Assert.Equal("支払銀行名・支店名=MIZUHO/SHINJUKU/MUFG/UMEDA", xls.Cell("G5").Str & "=" & String.Join("/", Enumerable.Range(7, 4).Select(Function(r) xls.Cell("G" & r).Str)))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Runs the work with the statement set on 普通預金 as 01-39 sets it (付加情報 used, the statement made, 普通預金 on it) and
+    ''' 普通預金's sub-accounts switched on, count of them (001 テスト補助, 002 テスト補助2, ...); puts all back afterwards.
+    ''' </summary>
+    Private Shared Sub OnStatement(ByVal chohyoID As Integer, ByVal count As Integer, ByVal work As Action)
         Dim start As Date = Date.Now.AddMinutes(-1)
         Using con As SqlConnection = Connection.Create("Pap05DB")
             con.Open()
@@ -213,12 +276,11 @@ Public Class CMsHojoKamokuInputTests
                 Exec(con, "INSERT INTO M_ZaiFukaInfoShiyo (JimushoID, NaibuID, ChohyoID, MakeKbn, ChohyoKbn) VALUES ('0001', 1, @p0, '1', '1')", chohyoID)
                 Exec(con, "INSERT INTO M_ZaiFukaInfoKamokuSettei (JimushoID, NaibuID, ChohyoKbn, ChohyoID, KamokuNaibuID) VALUES ('0001', 1, '1', @p0, @p1)", chohyoID, KamokuNaibuID)
                 Exec(con, "UPDATE M_ZaiKanjoKamoku SET HojoShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", KamokuNaibuID)
-                Exec(con, "INSERT INTO M_ZaiHojoKamoku (JimushoID, NaibuID, KamokuNaibuID, HojoCode, HojoNaibuID, HojoName, HyojiName, KazeiKbn, ZeirituKbn, ZeiritsuHenkoKbn, InputKbn, SeikyuKbn, DeleteKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, @p0, '001', 1, N'テスト補助', N'テスト補助', 0, '0', '0', '0', '2', 0, 'zai01', '2026-04-01')", KamokuNaibuID)
-                job.Run("mnuMsHojoKamokuInput", Sub(screen)
-                                                    ChooseAccount(screen)
-                                                    DirectCast(screen.Controls.Find("btnKakuchoHojo", True).Single(), Button).PerformClick()
-                                                    Application.DoEvents()
-                                                End Sub)
+                For i As Integer = 1 To count
+                    Exec(con, "INSERT INTO M_ZaiHojoKamoku (JimushoID, NaibuID, KamokuNaibuID, HojoCode, HojoNaibuID, HojoName, HyojiName, KazeiKbn, ZeirituKbn, ZeiritsuHenkoKbn, InputKbn, SeikyuKbn, DeleteKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, @p0, @p1, @p2, @p3, @p3, 0, '0', '0', '0', '2', 0, 'zai01', '2026-04-01')",
+                         KamokuNaibuID, i.ToString("000"), i, "テスト補助" & If(i = 1, "", i.ToString()))
+                Next
+                work()
             Finally
                 Exec(con, "DELETE FROM M_ZaiKakuchoKanjoKus WHERE JimushoID = '0001' AND NaibuID = 1")
                 Exec(con, "DELETE FROM M_ZaiKakuchoHojoKus WHERE JimushoID = '0001' AND NaibuID = 1")
@@ -228,9 +290,28 @@ Public Class CMsHojoKamokuInputTests
                 PutBack(con, start)
             End Try
         End Using
-        Assert.Empty(job.Errors)
-        Assert.Equal("コード=001,科目・補助科目名=テスト補助," & columns, shown)
     End Sub
+
+    ''' <summary>Keys typed into the screen as the message loop hands them on: each key down to the focused control, then its
+    ''' character to where the focus went ("~" is Enter).</summary>
+    Private Shared Sub Keyboard(ByVal screen As Form, ByVal typed As String)
+        Dim wndProc As Reflection.MethodInfo = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim focused As Func(Of Control) = Function() Descendants(screen).Last(Function(c) c.Focused)
+        For Each ch As Char In typed
+            Dim target As Control = focused()
+            Dim down As Message = Message.Create(target.Handle, &H100, New IntPtr(If(ch = "~"c, Keys.Enter, CType(AscW(ch), Keys))), IntPtr.Zero)
+            If target.PreProcessControlMessage(down) <> PreProcessControlState.MessageProcessed Then
+                wndProc.Invoke(target, New Object() {down})
+                target = focused()
+                wndProc.Invoke(target, New Object() {Message.Create(target.Handle, &H102, New IntPtr(If(ch = "~"c, 13, AscW(ch))), IntPtr.Zero)})
+            End If
+            Application.DoEvents()
+        Next
+    End Sub
+
+    Private Shared Function Descendants(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
+    End Function
 
     ''' <summary>Puts back account 131 (its tax kinds and sub-account settings as seeded), its sub-accounts and the history rows written since start.</summary>
     Private Shared Sub PutBack(ByVal con As SqlConnection, ByVal start As Date)
