@@ -238,7 +238,7 @@ Partial Public Class frmZaiMsKusYukashoken
             ' This writes back row by row in the same order that SetData used to fill the
             ' sheet.
             kakuchoHojoKu.NYukashokenKbn = shtYukashoken.Controller.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.Kubun, idx))          ' 区分
-            kakuchoHojoKu.YukashokenTekiyo = CStr(shtYukashoken.Controller.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.Tekyo, idx)))
+            kakuchoHojoKu.NYukashokenTekiyo = shtYukashoken.Controller.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.Tekyo, idx))
             idx += 1
         Next
 

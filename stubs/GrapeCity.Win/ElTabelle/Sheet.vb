@@ -1019,6 +1019,9 @@ Namespace GrapeCity.Win.ElTabelle
             Set(value As Position)
                 ' a move the caller makes while the user is in the grid leaves the cell as the user's own move does
                 ' (LeaveCell, which may refuse it), where its handlers take in what was typed
+                ' a cell of a range merged over rows is the range's first cell
+                Dim m As Range = m_MergedRanges.LastOrDefault(Function(r) r.TopRow < r.BottomRow AndAlso r.LeftColumn <= value.Column AndAlso value.Column <= r.RightColumn AndAlso r.TopRow <= value.Row AndAlso value.Row <= r.BottomRow)
+                If m IsNot Nothing Then value = New Position(m.LeftColumn, m.TopRow)
                 If ContainsFocus AndAlso Not m_InLeaveCell AndAlso (value.Row <> CurrentRow OrElse value.Column <> CurrentColumn) _
                     AndAlso Not OnGridLeaveCell(CurrentRow, CurrentColumn, value.Row, value.Column) Then Return
                 MoveTo(value.Row, value.Column)
@@ -1145,7 +1148,7 @@ Namespace GrapeCity.Win.ElTabelle
             Select Case action
                 Case ElTabelle.KeyAction.NextRow : MoveBy(1, 0, False)
                 Case ElTabelle.KeyAction.PreviousRow : MoveBy(-1, 0, False)
-                Case ElTabelle.KeyAction.NextColumn : MoveBy(0, 1, False)
+                Case ElTabelle.KeyAction.NextColumn : MoveBy(0, 1, CurrentColumn = View.ColumnCount - 1 AndAlso CurrentRow < View.RowCount - 1) ' from the row's end on to the next row
                 Case ElTabelle.KeyAction.PreviousColumn : MoveBy(0, -1, False)
                 Case ElTabelle.KeyAction.ForwardCell, ElTabelle.KeyAction.Return : MoveBy(0, 1, True)
                 Case ElTabelle.KeyAction.BackwardCell : MoveBy(0, -1, True)
@@ -1203,6 +1206,10 @@ Namespace GrapeCity.Win.ElTabelle
                     dst.AlignHorizontal = src.AlignHorizontal : dst.AlignVertical = src.AlignVertical
                     dst.Font = src.Font : dst.ImeMode = src.ImeMode : dst.Border = src.Border
                 End If
+            Next
+            ' the merged ranges within the source go with it
+            For Each m As Range In m_MergedRanges.Where(Function(r) r.LeftColumn >= source.LeftColumn AndAlso r.RightColumn <= source.RightColumn AndAlso r.TopRow >= source.TopRow AndAlso r.BottomRow <= source.BottomRow).ToList()
+                m_MergedRanges.Add(New Range(m.LeftColumn - source.LeftColumn + destination.Column, m.TopRow - source.TopRow + destination.Row, m.RightColumn - source.LeftColumn + destination.Column, m.BottomRow - source.TopRow + destination.Row))
             Next
             RefreshView()
         End Sub

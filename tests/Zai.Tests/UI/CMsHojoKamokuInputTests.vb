@@ -232,6 +232,81 @@ Public Class CMsHojoKamokuInputTests
         Assert.Equal("コード=001,科目・補助科目名=テスト補助," & columns, shown)
     End Sub
 
+    ''' <summary>
+    ''' 01-33 拡張補助 on 普通預金 with two sub-accounts (001, 002), set on each statement as above: what is typed in the grid,
+    ''' cell by cell with Enter ("" or "-": Enter only), is kept by 確認 and the screen's close, and printed from the screen
+    ''' opened again (F9 出力指示, F9) under its heading in the workbook (有価証券 leaves the first 摘要 blank; its 区分 takes no typing).
+    ''' </summary>
+    <Theory>
+    <InlineData(1, "shtYochokin", "|Mizuho|Shinjuku|Futsu|1234567|Main|-|MUFG|Umeda|Toza|7654321|Sub", "G5=金融機関名・支店名,G7=Mizuho,G8=Shinjuku,I5=種類,I7=Futsu,K5=口座番号,K7=1234567,M5=摘要,M7=Main,G9=MUFG,G10=Umeda,I9=Toza,K9=7654321,M9=Sub")>
+    <InlineData(5, "shtKashitsukekin", "Director|Tokyo 1-1|Officer|Osaka 2-2", "G5=関係,G7=Director,I5=所在地,I7=Tokyo 1-1,G8=Officer,I8=Osaka 2-2")>
+    <InlineData(6, "shtTanaoroshi", "Goods|Materials", "G5=摘要,G7=Goods,G8=Materials")>
+    <InlineData(7, "shtYukashoken", "-|-|-|Bonds", "I5=摘要,I7=,I8=Bonds")>
+    <InlineData(13, "shtKariirekin", "Bank|Nagoya 3-3|Parent|Kobe 4-4", "G5=関係,G7=Bank,I5=所在地,I7=Nagoya 3-3,G8=Parent,I8=Kobe 4-4")>
+    Public Sub ExtendedSubAccountsTypedArePrintedUnderTheirHeadings(ByVal chohyoID As Integer, ByVal sheetName As String, ByVal typed As String, ByVal cells As String)
+        Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "ReportPrint")
+        IO.Directory.CreateDirectory(dir)
+        Dim before As String() = IO.Directory.GetFiles(dir)
+        Dim input As New BMenuJob(Function(f)
+                                      If f.Name <> "frmZaiMsKakuchoHojoInput" Then Return False
+                                      Dim sheet = DirectCast(f.Controls.Find(sheetName, True).Single(), JalnorexSheetEx)
+                                      Dim view As DataGridView = BMenuJob.GridView(sheet)
+                                      For Each text As String In typed.Split("|"c)
+                                          If text <> "" AndAlso text <> "-" Then
+                                              sheet.EditState = True
+                                              view.EditingControl.Text = text
+                                          End If
+                                          Dim at As Control = If(view.EditingControl, view)
+                                          at.PreProcessMessage(Message.Create(at.Handle, &H100, New IntPtr(CInt(Keys.Enter)), IntPtr.Zero))
+                                          Application.DoEvents()
+                                      Next
+                                      DirectCast(f.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                      Application.DoEvents()
+                                      Return True
+                                  End Function)
+        Dim print As New BMenuJob(Function(f)
+                                      If f.Name = "frmZaiMsKakuchoHojoInput" OrElse f.Name = "frmZaiMsKakuchoHojoOutput" Then BMenuJob.Press(f, 9)
+                                      Return False
+                                  End Function)
+        Dim start As Date = Date.Now.AddMinutes(-1)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                Exec(con, "UPDATE M_ZaiBasicInfo SET UchiwakeshoShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1")
+                Exec(con, "INSERT INTO M_ZaiFukaInfoShiyo (JimushoID, NaibuID, ChohyoID, MakeKbn, ChohyoKbn) VALUES ('0001', 1, @p0, '1', '1')", chohyoID)
+                Exec(con, "INSERT INTO M_ZaiFukaInfoKamokuSettei (JimushoID, NaibuID, ChohyoKbn, ChohyoID, KamokuNaibuID) VALUES ('0001', 1, '1', @p0, @p1)", chohyoID, KamokuNaibuID)
+                Exec(con, "UPDATE M_ZaiKanjoKamoku SET HojoShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", KamokuNaibuID)
+                For Each hojo As Integer In {1, 2}
+                    Exec(con, "INSERT INTO M_ZaiHojoKamoku (JimushoID, NaibuID, KamokuNaibuID, HojoCode, HojoNaibuID, HojoName, HyojiName, KazeiKbn, ZeirituKbn, ZeiritsuHenkoKbn, InputKbn, SeikyuKbn, DeleteKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, @p0, @p1, @p2, @p3, @p3, 0, '0', '0', '0', '2', 0, 'zai01', '2026-04-01')", KamokuNaibuID, "00" & hojo, hojo, "補助" & hojo)
+                Next
+                For Each job As BMenuJob In {input, print}
+                    job.Run("mnuMsHojoKamokuInput", Sub(screen)
+                                                        ChooseAccount(screen)
+                                                        DirectCast(screen.Controls.Find("btnKakuchoHojo", True).Single(), Button).PerformClick()
+                                                        Application.DoEvents()
+                                                        screen.Close()
+                                                        Application.DoEvents()
+                                                    End Sub)
+                Next
+            Finally
+                Exec(con, "DELETE FROM M_ZaiKakuchoKanjoKus WHERE JimushoID = '0001' AND NaibuID = 1")
+                Exec(con, "DELETE FROM M_ZaiKakuchoHojoKus WHERE JimushoID = '0001' AND NaibuID = 1")
+                Exec(con, "DELETE FROM M_ZaiFukaInfoKamokuSettei WHERE JimushoID = '0001' AND NaibuID = 1")
+                Exec(con, "DELETE FROM M_ZaiFukaInfoShiyo WHERE JimushoID = '0001' AND NaibuID = 1")
+                Exec(con, "UPDATE M_ZaiBasicInfo SET UchiwakeshoShiyoKbn = 0 WHERE JimushoID = '0001' AND NaibuID = 1")
+                PutBack(con, start)
+            End Try
+        End Using
+        Assert.Empty(input.Errors.Concat(print.Errors))
+        Assert.DoesNotContain(input.Messages, Function(m) m.Contains("例外"))
+        Dim book As String = IO.Directory.GetFiles(dir, "ZaiMsKakuchoHojoOutputEdit-*.xlsx").Except(before).SingleOrDefault()
+        Assert.True(book IsNot Nothing, "no workbook was written: " & String.Join(" | ", print.Messages))
+        Using xls As New ExcelCreator.XlsCreator()
+            xls.ReadBook(book)
+            Assert.Equal(cells, String.Join(",", cells.Split(","c).Select(Function(c) c.Split("="c)(0)).Select(Function(a) a & "=" & xls.Cell(a).Str)))
+        End Using
+    End Sub
+
     ''' <summary>Puts back account 131 (its tax kinds and sub-account settings as seeded), its sub-accounts and the history rows written since start.</summary>
     Private Shared Sub PutBack(ByVal con As SqlConnection, ByVal start As Date)
         Exec(con, "DELETE FROM M_ZaiHojoZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", KamokuNaibuID)
