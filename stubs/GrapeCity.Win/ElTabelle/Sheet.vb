@@ -1024,6 +1024,9 @@ Namespace GrapeCity.Win.ElTabelle
             Set(value As Position)
                 ' a move the caller makes while the user is in the grid leaves the cell as the user's own move does
                 ' (LeaveCell, which may refuse it), where its handlers take in what was typed
+                ' a cell of a range merged over rows is the range's first cell
+                Dim m As Range = m_MergedRanges.LastOrDefault(Function(r) r.TopRow < r.BottomRow AndAlso r.LeftColumn <= value.Column AndAlso value.Column <= r.RightColumn AndAlso r.TopRow <= value.Row AndAlso value.Row <= r.BottomRow)
+                If m IsNot Nothing Then value = New Position(m.LeftColumn, m.TopRow)
                 If ContainsFocus AndAlso Not m_InLeaveCell AndAlso (value.Row <> CurrentRow OrElse value.Column <> CurrentColumn) _
                     AndAlso Not OnGridLeaveCell(CurrentRow, CurrentColumn, value.Row, value.Column) Then Return
                 MoveTo(value.Row, value.Column)
@@ -1150,7 +1153,7 @@ Namespace GrapeCity.Win.ElTabelle
             Select Case action
                 Case ElTabelle.KeyAction.NextRow : MoveBy(1, 0, False)
                 Case ElTabelle.KeyAction.PreviousRow : MoveBy(-1, 0, False)
-                Case ElTabelle.KeyAction.NextColumn : MoveBy(0, 1, False)
+                Case ElTabelle.KeyAction.NextColumn : MoveBy(0, 1, CurrentColumn = View.ColumnCount - 1 AndAlso CurrentRow < View.RowCount - 1) ' from the row's end on to the next row
                 Case ElTabelle.KeyAction.PreviousColumn : MoveBy(0, -1, False)
                 Case ElTabelle.KeyAction.ForwardCell, ElTabelle.KeyAction.Return : MoveBy(0, 1, True)
                 Case ElTabelle.KeyAction.BackwardCell : MoveBy(0, -1, True)
@@ -1187,11 +1190,10 @@ Namespace GrapeCity.Win.ElTabelle
 
         ''' <summary>Copies the range's cells to the block starting at the destination: values, with
         ''' ValueAttributesAndLayout also editor, colours, lock and alignment; All carries those cell settings alone
-        ''' (05-31's 行挿入 lays the settings of the row below onto its new blank row, then locks that row as blank); OnlySheetData and Paste
-        ''' also carry the merged ranges within the source (003's 受取手形/支払手形 lay their two-row template onto each sub-account's
-        ''' pair of rows)</summary>
+        ''' (05-31's 行挿入 lays the settings of the row below onto its new blank row, then locks that row as blank); every mode
+        ''' also carries the merged ranges within the source (003's 預貯金, 受取手形 and 支払手形 lay their two-row template onto each
+        ''' sub-account's pair of rows)</summary>
         Public Sub Copy(ByVal source As Range, ByVal destination As Position, Optional ByVal mode As DataTransferMode = DataTransferMode.Data)
-            Dim withLayout As Boolean = (mode = DataTransferMode.OnlySheetData OrElse mode = DataTransferMode.Paste)
             Dim withStyle As Boolean = (mode = DataTransferMode.All OrElse mode = DataTransferMode.ValueAttributesAndLayout)
             Dim values As New List(Of Tuple(Of Integer, Integer, Cell))()
             For r As Integer = source.TopRow To Math.Min(source.BottomRow, m_MaxRows - 1)
@@ -1212,11 +1214,10 @@ Namespace GrapeCity.Win.ElTabelle
                     dst.Font = src.Font : dst.ImeMode = src.ImeMode : dst.Border = src.Border
                 End If
             Next
-            If withLayout Then
-                For Each m As Range In m_MergedRanges.Where(Function(x) x.LeftColumn >= source.LeftColumn AndAlso x.TopRow >= source.TopRow AndAlso x.RightColumn <= source.RightColumn AndAlso x.BottomRow <= source.BottomRow).ToList()
-                    m_MergedRanges.Add(New Range(m.LeftColumn - source.LeftColumn + destination.Column, m.TopRow - source.TopRow + destination.Row, m.RightColumn - source.LeftColumn + destination.Column, m.BottomRow - source.TopRow + destination.Row))
-                Next
-            End If
+            ' the merged ranges within the source go with it
+            For Each m As Range In m_MergedRanges.Where(Function(r) r.LeftColumn >= source.LeftColumn AndAlso r.RightColumn <= source.RightColumn AndAlso r.TopRow >= source.TopRow AndAlso r.BottomRow <= source.BottomRow).ToList()
+                m_MergedRanges.Add(New Range(m.LeftColumn - source.LeftColumn + destination.Column, m.TopRow - source.TopRow + destination.Row, m.RightColumn - source.LeftColumn + destination.Column, m.BottomRow - source.TopRow + destination.Row))
+            Next
             RefreshView()
         End Sub
 
