@@ -232,6 +232,78 @@ Public Class CMsHojoKamokuInputTests
         Assert.Equal("コード=001,科目・補助科目名=テスト補助," & columns, shown)
     End Sub
 
+    ''' <summary>
+    ''' 01-33 拡張補助 (as above) for the statements of a line a sub-account, 普通預金 with two (001, 002): 相手先所在地 and
+    ''' the other column (摘要 or 関係) typed by the keys (Enter moves on, past code and name to the next line), kept by 終了,
+    ''' shown again on the next opening and printed by F9 (出力指示, then F9) into the workbook, each under its own heading.
+    ''' </summary>
+    <Theory>
+    <InlineData(3, "摘要")>
+    <InlineData(4, "関係")>
+    <InlineData(10, "摘要")>
+    <InlineData(11, "関係")>
+    Public Sub TypedExtendedSubAccountsArePrintedUnderTheirHeadings(ByVal chohyoID As Integer, ByVal other As String)
+        Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "ReportPrint")
+        IO.Directory.CreateDirectory(dir)
+        Dim before As String() = IO.Directory.GetFiles(dir)
+        Dim typing As New BMenuJob(Function(f)
+                                       If f.Name <> "frmZaiMsKakuchoHojoInput" Then Return False
+                                       Dim wndProc As Reflection.MethodInfo = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                       For Each ch As Char In "ADDR1~NOTE1~ADDR2~NOTE2~"
+                                           Dim focused As Control = FtScreen.All(f).Last(Function(c) c.Focused)
+                                           Dim down As Message = Message.Create(focused.Handle, &H100, New IntPtr(If(ch = "~"c, Keys.Enter, CType(AscW(ch), Keys))), IntPtr.Zero)
+                                           If focused.PreProcessControlMessage(down) <> PreProcessControlState.MessageProcessed Then
+                                               wndProc.Invoke(focused, New Object() {down})
+                                               focused = FtScreen.All(f).Last(Function(c) c.Focused)
+                                               wndProc.Invoke(focused, New Object() {Message.Create(focused.Handle, &H102, New IntPtr(If(ch = "~"c, 13, AscW(ch))), IntPtr.Zero)})
+                                           End If
+                                           Application.DoEvents()
+                                       Next
+                                       Return False
+                                   End Function)
+        Dim printing As New BMenuJob(Function(f)
+                                         If f.Name = "frmZaiMsKakuchoHojoInput" OrElse f.Name = "frmZaiMsKakuchoHojoOutput" Then BMenuJob.Press(f, 9)
+                                         Return False
+                                     End Function)
+        Dim start As Date = Date.Now.AddMinutes(-1)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                Exec(con, "UPDATE M_ZaiBasicInfo SET UchiwakeshoShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1")
+                Exec(con, "INSERT INTO M_ZaiFukaInfoShiyo (JimushoID, NaibuID, ChohyoID, MakeKbn, ChohyoKbn) VALUES ('0001', 1, @p0, '1', '1')", chohyoID)
+                Exec(con, "INSERT INTO M_ZaiFukaInfoKamokuSettei (JimushoID, NaibuID, ChohyoKbn, ChohyoID, KamokuNaibuID) VALUES ('0001', 1, '1', @p0, @p1)", chohyoID, KamokuNaibuID)
+                Exec(con, "UPDATE M_ZaiKanjoKamoku SET HojoShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", KamokuNaibuID)
+                For Each hojo As Integer In {1, 2}
+                    Exec(con, "INSERT INTO M_ZaiHojoKamoku (JimushoID, NaibuID, KamokuNaibuID, HojoCode, HojoNaibuID, HojoName, HyojiName, KazeiKbn, ZeirituKbn, ZeiritsuHenkoKbn, InputKbn, SeikyuKbn, DeleteKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, @p0, @p1, @p2, @p3, @p3, 0, '0', '0', '0', '2', 0, 'zai01', '2026-04-01')", KamokuNaibuID, "00" & hojo, hojo, "補助" & hojo)
+                Next
+                For Each job As BMenuJob In {typing, printing}
+                    job.Run("mnuMsHojoKamokuInput", Sub(screen)
+                                                        ChooseAccount(screen)
+                                                        DirectCast(screen.Controls.Find("btnKakuchoHojo", True).Single(), Button).PerformClick()
+                                                        Application.DoEvents()
+                                                        BMenuJob.Press(screen, 12)
+                                                    End Sub)
+                Next
+            Finally
+                Exec(con, "DELETE FROM M_ZaiKakuchoKanjoKus WHERE JimushoID = '0001' AND NaibuID = 1")
+                Exec(con, "DELETE FROM M_ZaiKakuchoHojoKus WHERE JimushoID = '0001' AND NaibuID = 1")
+                Exec(con, "DELETE FROM M_ZaiFukaInfoKamokuSettei WHERE JimushoID = '0001' AND NaibuID = 1")
+                Exec(con, "DELETE FROM M_ZaiFukaInfoShiyo WHERE JimushoID = '0001' AND NaibuID = 1")
+                Exec(con, "UPDATE M_ZaiBasicInfo SET UchiwakeshoShiyoKbn = 0 WHERE JimushoID = '0001' AND NaibuID = 1")
+                PutBack(con, start)
+            End Try
+        End Using
+        Assert.Empty(typing.Errors.Concat(printing.Errors))
+        Dim book As String = IO.Directory.GetFiles(dir, "ZaiMsKakuchoHojoOutputEdit-*.xlsx").Except(before).SingleOrDefault()
+        Assert.True(book IsNot Nothing, "no workbook was written: " & String.Join(" | ", printing.Messages))
+        Using xls As New ExcelCreator.XlsCreator()
+            xls.ReadBook(book)
+            ' Under G5 and I5 the account's line (6), then a line a sub-account.
+            Assert.Equal(String.Join("|", "001", "相手先所在地", "ADDR1", "ADDR2", other, "NOTE1", "NOTE2"),
+                         String.Join("|", {"B7", "G5", "G7", "G8", "I5", "I7", "I8"}.Select(Function(c) xls.Cell(c).Str)))
+        End Using
+    End Sub
+
     ''' <summary>Puts back account 131 (its tax kinds and sub-account settings as seeded), its sub-accounts and the history rows written since start.</summary>
     Private Shared Sub PutBack(ByVal con As SqlConnection, ByVal start As Date)
         Exec(con, "DELETE FROM M_ZaiHojoZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", KamokuNaibuID)
