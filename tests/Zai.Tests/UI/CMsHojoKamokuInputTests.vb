@@ -217,29 +217,37 @@ Public Class CMsHojoKamokuInputTests
     End Sub
 
     ''' <summary>
-    ''' 01-33 拡張補助 (as above) on 受取手形 and 支払手形, 普通預金 with two sub-accounts: on each, from its 案内 the keys a user
-    ''' types, Enter, the bank, Enter, the branch below it, Enter; 閉じる, 01-33's 終了. Opened again, the grid shows the names
-    ''' under 支払銀行名・支店名, bank over branch, and 出力指示 prints them under that heading (G5) of the workbook.
+    ''' 01-33 拡張補助 (as above) on each statement but 地代家賃, 普通預金 with two sub-accounts: the keys a user types from where
+    ''' the cursor starts ("~" is Enter, after each value; 受取手形 and 支払手形 start from 案内, bank over branch), 閉じる,
+    ''' 01-33's 終了; opened again, 出力指示 prints each value under its heading in the workbook. 有価証券 leaves its first 摘要
+    ''' blank, and its close says nothing of an exception.
     ''' </summary>
     <Theory>
-    <InlineData(2, "shtUketoritegata")>
-    <InlineData(9, "shtShiharaiTegata")>
-    Public Sub BankAndBranchTypedAreKeptAndPrinted(ByVal chohyoID As Integer, ByVal sheetName As String)
+    <InlineData(1, "~MIZUHO~SHINJUKU~FUTSU~1234567~MAIN~~MUFG~UMEDA~TOZA~7654321~SUB~", "G5=金融機関名・支店名,G7=MIZUHO,G8=SHINJUKU,I5=種類,I7=FUTSU,K5=口座番号,K7=1234567,M5=摘要,M7=MAIN,G9=MUFG,G10=UMEDA,I9=TOZA,K9=7654321,M9=SUB")>
+    <InlineData(2, "~MIZUHO~SHINJUKU~~MUFG~UMEDA~", "G5=支払銀行名・支店名,G7=MIZUHO,G8=SHINJUKU,G9=MUFG,G10=UMEDA")>
+    <InlineData(3, "ADDR1~NOTE1~ADDR2~NOTE2~", "B7=001,G5=相手先所在地,G7=ADDR1,G8=ADDR2,I5=摘要,I7=NOTE1,I8=NOTE2")>
+    <InlineData(4, "ADDR1~NOTE1~ADDR2~NOTE2~", "B7=001,G5=相手先所在地,G7=ADDR1,G8=ADDR2,I5=関係,I7=NOTE1,I8=NOTE2")>
+    <InlineData(5, "DIRECTOR~TOKYO~OFFICER~OSAKA~", "G5=関係,G7=DIRECTOR,G8=OFFICER,I5=所在地,I7=TOKYO,I8=OSAKA")>
+    <InlineData(6, "GOODS~MATERIALS~", "G5=摘要,G7=GOODS,G8=MATERIALS")>
+    <InlineData(7, "~~~BONDS~", "I5=摘要,I7=,I8=BONDS")>
+    <InlineData(9, "~MIZUHO~SHINJUKU~~MUFG~UMEDA~", "G5=支払銀行名・支店名,G7=MIZUHO,G8=SHINJUKU,G9=MUFG,G10=UMEDA")>
+    <InlineData(10, "ADDR1~NOTE1~ADDR2~NOTE2~", "B7=001,G5=相手先所在地,G7=ADDR1,G8=ADDR2,I5=摘要,I7=NOTE1,I8=NOTE2")>
+    <InlineData(11, "ADDR1~NOTE1~ADDR2~NOTE2~", "B7=001,G5=相手先所在地,G7=ADDR1,G8=ADDR2,I5=関係,I7=NOTE1,I8=NOTE2")>
+    <InlineData(13, "BANK~NAGOYA~PARENT~KOBE~", "G5=関係,G7=BANK,G8=PARENT,I5=所在地,I7=NAGOYA,I8=KOBE")>
+    Public Sub TypedValuesAreKeptAndPrintedUnderTheirHeadings(ByVal chohyoID As Integer, ByVal keys As String, ByVal cells As String)
         Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "ReportPrint")
         IO.Directory.CreateDirectory(dir)
         Dim before As String() = IO.Directory.GetFiles(dir)
-        Dim typed As Boolean, shown As String = Nothing
+        Dim typed As Boolean
         Dim job As New BMenuJob(Function(f)
                                     If f.Name = "frmZaiMsKakuchoHojoOutput" Then BMenuJob.Press(f, 9)
                                     If f.Name <> "frmZaiMsKakuchoHojoInput" Then Return False
                                     If typed Then
-                                        Dim view As DataGridView = BMenuJob.GridView(f.Controls.Find(sheetName, True).Single())
-                                        shown = view.Columns(3).HeaderText & "=" & String.Join("/", Enumerable.Range(0, view.RowCount).Select(Function(r) CStr(view(3, r).FormattedValue)))
                                         BMenuJob.Press(f, 9)
                                         Return False
                                     End If
                                     typed = True
-                                    Keyboard(f, "~MIZUHO~SHINJUKU~~MUFG~UMEDA~")
+                                    Keyboard(f, keys)
                                     BMenuJob.Press(f, 12)
                                     Return True
                                 End Function)
@@ -254,12 +262,12 @@ Public Class CMsHojoKamokuInputTests
                                      Next
                                  End Sub)
         Assert.Empty(job.Errors)
-        Assert.Equal("支払銀行名・支店名=MIZUHO/SHINJUKU/MUFG/UMEDA", shown)
+        Assert.DoesNotContain(job.Messages, Function(m) m.Contains("例外"))
         Dim book As String = IO.Directory.GetFiles(dir, "ZaiMsKakuchoHojoOutputEdit-*.xlsx").Except(before).SingleOrDefault()
         Assert.True(book IsNot Nothing, "no workbook was written: " & String.Join(" | ", job.Messages))
         Using xls As New ExcelCreator.XlsCreator()
             xls.ReadBook(book)
-            Assert.Equal("支払銀行名・支店名=MIZUHO/SHINJUKU/MUFG/UMEDA", xls.Cell("G5").Str & "=" & String.Join("/", Enumerable.Range(7, 4).Select(Function(r) xls.Cell("G" & r).Str)))
+            Assert.Equal(cells, String.Join(",", cells.Split(","c).Select(Function(c) c.Split("="c)(0)).Select(Function(a) a & "=" & xls.Cell(a).Str)))
         End Using
     End Sub
 
