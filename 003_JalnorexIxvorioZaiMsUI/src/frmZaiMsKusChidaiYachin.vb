@@ -656,7 +656,7 @@ Partial Public Class frmZaiMsKusChidaiYachin
                 findEditor = CType(shtChidaiYachin(SheetColumn.TaishoKikanG, idx).Editor, SuperiorComboEditor)
                 ' The era text is looked up in the combo items by exact match to get the item's
                 ' numeric value, which ToChristianEra then uses.
-                year = CInt(findEditor.Items(findEditor.FindStringExact(era, TargetMember.Value)).Value)
+                year = CInt(findEditor.Items(findEditor.FindStringExact(era, TargetMember.Text)).Value)
                 ' The stored date is always the first day of the month, taken from the minimum of
                 ' GetDayRange.
                 FnKakuchoHojoKusRow.NChidaiYachinFromTaishoKikan = DU.ToChristianEra(year, CInt(yearStr), CInt(monthStr), DU.GetDayRange(era, CInt(yearStr), CInt(monthStr)).Min)
@@ -671,7 +671,7 @@ Partial Public Class frmZaiMsKusChidaiYachin
             ' All three parts must be filled, or the end date is stored as DBNull.
             If era <> "" AndAlso yearStr <> "" AndAlso monthStr <> "" Then
                 findEditor = CType(shtChidaiYachin(SheetColumn.TaishoKikanG, idx + 1).Editor, SuperiorComboEditor)
-                year = CInt(findEditor.Items(findEditor.FindStringExact(era, TargetMember.Value)).Value)
+                year = CInt(findEditor.Items(findEditor.FindStringExact(era, TargetMember.Text)).Value)
                 FnKakuchoHojoKusRow.NChidaiYachinToTaishoKikan = DU.ToChristianEra(year, CInt(yearStr), CInt(monthStr), DU.GetDayRange(era, CInt(yearStr), CInt(monthStr)).Min)
             Else
                 FnKakuchoHojoKusRow.NChidaiYachinToTaishoKikan = DBNull.Value

@@ -453,6 +453,8 @@ Namespace GrapeCity.Win.ElTabelle
                     Return
                 End If
             End If
+            ' nor does an empty edit blank it (its value was set while the edit was open, as the era cell's KeyDown sets it)
+            If combo IsNot Nothing AndAlso s = "" AndAlso Not combo.Editable Then Return
             StoringEdit = True
             If TypeOf c.Editor Is Editors.NumberEditor Then
                 Dim d As Decimal
@@ -774,6 +776,11 @@ Namespace GrapeCity.Win.ElTabelle
             If CurrentRow = row AndAlso CurrentColumn = column AndAlso row < View.RowCount AndAlso column < View.ColumnCount AndAlso Not CanEnter(row, column) Then MoveBy(0, 1, True)
         End Sub
 
+        ''' <summary>The first cell of the merged range a view cell lies in (the cell itself if none)</summary>
+        Friend Overridable Function MergedFirst(ByVal row As Integer, ByVal column As Integer) As Point
+            Return New Point(column, row)
+        End Function
+
         ''' <summary>Moves the current cell by a key action</summary>
         Protected Sub MoveBy(ByVal rows As Integer, ByVal columns As Integer, ByVal wrap As Boolean)
             Dim r As Integer = CurrentRow + rows
@@ -789,6 +796,7 @@ Namespace GrapeCity.Win.ElTabelle
             End If
             r = Math.Max(0, Math.Min(View.RowCount - 1, r))
             c = Math.Max(0, Math.Min(View.ColumnCount - 1, c))
+            Dim first As Point = MergedFirst(r, c) : r = first.Y : c = first.X
             View.EndEdit()
             If View.RowCount > 0 AndAlso View.ColumnCount > 0 Then View.CurrentCell = View(c, r)
         End Sub
@@ -951,16 +959,21 @@ Namespace GrapeCity.Win.ElTabelle
 
         Private ReadOnly m_MergedRanges As New List(Of Range)()
 
-        ''' <summary>Merges a range of cells (kept in the list of merged ranges; a one-row range is shown as one cell)</summary>
+        ''' <summary>Merges a range of cells (kept in the list of merged ranges, shown as one cell, entered at its first cell)</summary>
         Public Sub Merge(ByVal range As Range)
             m_MergedRanges.Add(range)
             RefreshView()
         End Sub
 
-        ''' <summary>Paints each cell of a merged one-row range as its part of one cell that shows the range's first cell</summary>
+        Friend Overrides Function MergedFirst(ByVal row As Integer, ByVal column As Integer) As Point
+            Dim m As Range = m_MergedRanges.LastOrDefault(Function(r) r.TopRow <= row AndAlso row <= r.BottomRow AndAlso r.LeftColumn <= column AndAlso column <= r.RightColumn)
+            Return If(m Is Nothing, New Point(column, row), New Point(m.LeftColumn, m.TopRow))
+        End Function
+
+        ''' <summary>Paints each cell of a merged range as its part of one cell that shows the range's first cell</summary>
         Private Sub PaintMerged(ByVal sender As Object, ByVal e As DataGridViewCellPaintingEventArgs)
             If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
-            Dim m As Range = m_MergedRanges.LastOrDefault(Function(r) r.TopRow = e.RowIndex AndAlso r.BottomRow = e.RowIndex AndAlso r.LeftColumn < r.RightColumn AndAlso r.LeftColumn <= e.ColumnIndex AndAlso e.ColumnIndex <= r.RightColumn)
+            Dim m As Range = m_MergedRanges.LastOrDefault(Function(r) r.TopRow <= e.RowIndex AndAlso e.RowIndex <= r.BottomRow AndAlso (r.LeftColumn < r.RightColumn OrElse r.TopRow < r.BottomRow) AndAlso r.LeftColumn <= e.ColumnIndex AndAlso e.ColumnIndex <= r.RightColumn)
             If m Is Nothing Then Return
             Dim bounds As Rectangle = e.CellBounds
             For c As Integer = m.LeftColumn To Math.Min(m.RightColumn, View.ColumnCount - 1)
@@ -968,8 +981,13 @@ Namespace GrapeCity.Win.ElTabelle
                 If c < e.ColumnIndex Then bounds.X -= View.Columns(c).Width
                 bounds.Width += View.Columns(c).Width
             Next
-            Dim first As DataGridViewCell = View(m.LeftColumn, e.RowIndex)
-            Dim selected As Boolean = View.CurrentCell IsNot Nothing AndAlso View.CurrentCell.RowIndex = e.RowIndex AndAlso View.CurrentCell.ColumnIndex >= m.LeftColumn AndAlso View.CurrentCell.ColumnIndex <= m.RightColumn
+            For r As Integer = m.TopRow To Math.Min(m.BottomRow, View.RowCount - 1)
+                If r = e.RowIndex OrElse Not View.Rows(r).Visible Then Continue For
+                If r < e.RowIndex Then bounds.Y -= View.Rows(r).Height
+                bounds.Height += View.Rows(r).Height
+            Next
+            Dim first As DataGridViewCell = View(m.LeftColumn, m.TopRow)
+            Dim selected As Boolean = View.CurrentCell IsNot Nothing AndAlso View.CurrentCell.RowIndex >= m.TopRow AndAlso View.CurrentCell.RowIndex <= m.BottomRow AndAlso View.CurrentCell.ColumnIndex >= m.LeftColumn AndAlso View.CurrentCell.ColumnIndex <= m.RightColumn
             e.Graphics.SetClip(e.CellBounds)
             Using back As New SolidBrush(If(selected, e.CellStyle.SelectionBackColor, e.CellStyle.BackColor)), line As New Pen(View.GridColor)
                 e.Graphics.FillRectangle(back, bounds)
@@ -1017,6 +1035,7 @@ Namespace GrapeCity.Win.ElTabelle
                 Return New Position(CurrentColumn, CurrentRow)
             End Get
             Set(value As Position)
+                Dim first As Point = MergedFirst(value.Row, value.Column) : value = New Position(first.X, first.Y)
                 ' a move the caller makes while the user is in the grid leaves the cell as the user's own move does
                 ' (LeaveCell, which may refuse it), where its handlers take in what was typed
                 If ContainsFocus AndAlso Not m_InLeaveCell AndAlso (value.Row <> CurrentRow OrElse value.Column <> CurrentColumn) _
@@ -1149,6 +1168,14 @@ Namespace GrapeCity.Win.ElTabelle
                 Case ElTabelle.KeyAction.PreviousColumn : MoveBy(0, -1, False)
                 Case ElTabelle.KeyAction.ForwardCell, ElTabelle.KeyAction.Return : MoveBy(0, 1, True)
                 Case ElTabelle.KeyAction.BackwardCell : MoveBy(0, -1, True)
+                Case ElTabelle.KeyAction.MoveToNextColumnOrHome : MoveBy(0, 1, True)
+                Case ElTabelle.KeyAction.MoveToNextRowOrTop
+                    ' the row below the current cell (below its merged range), else the top of the next column
+                    Dim below As Integer = CurrentRow + 1
+                    For Each m As Range In m_MergedRanges.Where(Function(x) x.TopRow <= CurrentRow AndAlso CurrentRow <= x.BottomRow AndAlso x.LeftColumn <= CurrentColumn AndAlso CurrentColumn <= x.RightColumn)
+                        below = Math.Max(below, m.BottomRow + 1)
+                    Next
+                    If below < View.RowCount Then MoveBy(below - CurrentRow, 0, False) Else MoveBy(-CurrentRow, 1, True)
                 Case ElTabelle.KeyAction.EndEdit : EditState = False
                 Case ElTabelle.KeyAction.BeginEdit : EditState = True
                 Case ElTabelle.KeyAction.Cancel : View.CancelEdit() : EditState = False
@@ -1204,6 +1231,12 @@ Namespace GrapeCity.Win.ElTabelle
                     dst.Font = src.Font : dst.ImeMode = src.ImeMode : dst.Border = src.Border
                 End If
             Next
+            ' All carries the merged ranges that lie within the copied range too
+            If mode = DataTransferMode.All Then
+                For Each m As Range In m_MergedRanges.Where(Function(x) x.LeftColumn >= source.LeftColumn AndAlso x.TopRow >= source.TopRow AndAlso x.RightColumn <= source.RightColumn AndAlso x.BottomRow <= source.BottomRow).ToList()
+                    Merge(New Range(m.LeftColumn - source.LeftColumn + destination.Column, m.TopRow - source.TopRow + destination.Row, m.RightColumn - source.LeftColumn + destination.Column, m.BottomRow - source.TopRow + destination.Row))
+                Next
+            End If
             RefreshView()
         End Sub
 

@@ -143,30 +143,8 @@ Public Class CMsHojoKamokuInputTests
                                     If f.Name = "frmZaiMsKakuchoHojoInput" OrElse f.Name = "frmZaiMsKakuchoHojoOutput" Then BMenuJob.Press(f, 9)
                                     Return False
                                 End Function)
-        Dim start As Date = Date.Now.AddMinutes(-1)
-        Using con As SqlConnection = Connection.Create("Pap05DB")
-            con.Open()
-            Try
-                Exec(con, "UPDATE M_ZaiBasicInfo SET UchiwakeshoShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1")
-                ' The statements 01-39's 帳表別設定 makes (the combo of the print screen lists them)
-                For Each chohyoID As Integer In {1, 2, 3, 4, 5, 6, 7, 9, 10, 11, 13, 18}
-                    Exec(con, "INSERT INTO M_ZaiFukaInfoShiyo (JimushoID, NaibuID, ChohyoID, MakeKbn, ChohyoKbn) VALUES ('0001', 1, @p0, '1', '1')", chohyoID)
-                Next
-                Exec(con, "INSERT INTO M_ZaiFukaInfoKamokuSettei (JimushoID, NaibuID, ChohyoKbn, ChohyoID, KamokuNaibuID) VALUES ('0001', 1, '1', 1, @p0)", KamokuNaibuID)
-                job.Run("mnuMsHojoKamokuInput", Sub(screen)
-                                                    ChooseAccount(screen)
-                                                    DirectCast(screen.Controls.Find("btnKakuchoHojo", True).Single(), Button).PerformClick()
-                                                    Application.DoEvents()
-                                                End Sub)
-            Finally
-                Exec(con, "DELETE FROM M_ZaiKakuchoKanjoKus WHERE JimushoID = '0001' AND NaibuID = 1")
-                Exec(con, "DELETE FROM M_ZaiKakuchoHojoKus WHERE JimushoID = '0001' AND NaibuID = 1")
-                Exec(con, "DELETE FROM M_ZaiFukaInfoKamokuSettei WHERE JimushoID = '0001' AND NaibuID = 1")
-                Exec(con, "DELETE FROM M_ZaiFukaInfoShiyo WHERE JimushoID = '0001' AND NaibuID = 1")
-                Exec(con, "UPDATE M_ZaiBasicInfo SET UchiwakeshoShiyoKbn = 0 WHERE JimushoID = '0001' AND NaibuID = 1")
-                PutBack(con, start)
-            End Try
-        End Using
+        ' The statements 01-39's 帳表別設定 makes (the combo of the print screen lists them)
+        KakuchoHojo({1, 2, 3, 4, 5, 6, 7, 9, 10, 11, 13, 18}, 1, False, job)
         Assert.Empty(job.Errors)
         Dim book As String = IO.Directory.GetFiles(dir, "ZaiMsKakuchoHojoOutputEdit-*.xlsx").Except(before).SingleOrDefault()
         Assert.True(book IsNot Nothing, "no workbook was written: " & String.Join(" | ", job.Messages))
@@ -205,20 +183,74 @@ Public Class CMsHojoKamokuInputTests
                                     shown = String.Join(",", view.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText & If(CStr(view(c.Index, 0).FormattedValue) = "", "", "=" & CStr(view(c.Index, 0).FormattedValue))))
                                     Return False
                                 End Function)
+        KakuchoHojo({chohyoID}, chohyoID, True, job)
+        Assert.Empty(job.Errors)
+        Assert.Equal("コード=001,科目・補助科目名=テスト補助," & columns, shown)
+    End Sub
+
+    ''' <summary>
+    ''' 01-33 拡張補助 (as above) with 普通預金 set on 地代家賃, two rows a sub-account: a rent period typed by the screen's keys
+    ''' (property, landlord over its address, era key 5 (令和), year and month of start over end, summary; Enter between) is
+    ''' kept when the screen closes, shown again when it is opened again, and printed under its headings in the workbook.
+    ''' </summary>
+    <Fact>
+    Public Sub RentPeriodTypedIsKeptAndPrinted()
+        Dim shown As String = Nothing
+        Dim typing As New BMenuJob(Function(f)
+                                       If f.Name = "frmZaiMsKakuchoHojoInput" Then Keyboard(f, "SHINJUKU 1~YAMADA~SHIBUYA 2~5~6~4~5~7~3~OFFICE~")
+                                       Return False
+                                   End Function)
+        Dim printing As New BMenuJob(Function(f)
+                                         If f.Name = "frmZaiMsKakuchoHojoInput" Then
+                                             Dim view As DataGridView = BMenuJob.GridView(f.Controls.Find("shtChidaiYachin", True).Single())
+                                             shown = String.Join(",", {2, 3, 5, 6, 8, 10}.SelectMany(Function(c) {view(c, 0).FormattedValue, view(c, 1).FormattedValue}))
+                                         End If
+                                         If f.Name = "frmZaiMsKakuchoHojoInput" OrElse f.Name = "frmZaiMsKakuchoHojoOutput" Then BMenuJob.Press(f, 9)
+                                         Return False
+                                     End Function)
+        Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "ReportPrint")
+        IO.Directory.CreateDirectory(dir)
+        Dim before As String() = IO.Directory.GetFiles(dir)
+        KakuchoHojo({18}, 18, True, typing, printing)
+        Assert.Empty(typing.Errors.Concat(printing.Errors))
+        Assert.Equal("SHINJUKU 1,,YAMADA,SHIBUYA 2,令和,令和,6,7,4,3,OFFICE,", shown)
+        Dim book As String = IO.Directory.GetFiles(dir, "ZaiMsKakuchoHojoOutputEdit-*.xlsx").Except(before).SingleOrDefault()
+        Assert.True(book IsNot Nothing, "no workbook was written: " & String.Join(" | ", printing.Messages))
+        Using xls As New ExcelCreator.XlsCreator()
+            xls.ReadBook(book)
+            ' under the headings of rows 5 and 6, the sub-account's rows: property (G8), period from (row 8) over to (row 9),
+            ' landlord (G10) over its address (G11), summary (I10)
+            Assert.Equal({"物件の所在地", "SHINJUKU 1", "支払対象期間", "(自)", "令和", "6", "4", "(至)", "令和", "7", "3", "貸主の名称・所在地", "YAMADA", "SHIBUYA 2", "摘要", "OFFICE"},
+                         "G5 G8 I5 I8 K8 L8 N8 I9 K9 L9 N9 G6 G10 G11 I6 I10".Split(" "c).Select(Function(r) xls.Cell(r).Str.Trim()))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' 01-33 拡張補助 for 普通預金 set on a statement in 01-39 付加情報設定 (of the statements it makes), its sub-accounts switched
+    ''' on with one sub-account (001 テスト補助) where subAccount is True: each job presses 01-33's menu button, chooses the
+    ''' account and presses 拡張補助. The rows are put back at the end.
+    ''' </summary>
+    Private Shared Sub KakuchoHojo(ByVal chohyoIDs As Integer(), ByVal setOn As Integer, ByVal subAccount As Boolean, ByVal ParamArray jobs() As BMenuJob)
         Dim start As Date = Date.Now.AddMinutes(-1)
         Using con As SqlConnection = Connection.Create("Pap05DB")
             con.Open()
             Try
                 Exec(con, "UPDATE M_ZaiBasicInfo SET UchiwakeshoShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1")
-                Exec(con, "INSERT INTO M_ZaiFukaInfoShiyo (JimushoID, NaibuID, ChohyoID, MakeKbn, ChohyoKbn) VALUES ('0001', 1, @p0, '1', '1')", chohyoID)
-                Exec(con, "INSERT INTO M_ZaiFukaInfoKamokuSettei (JimushoID, NaibuID, ChohyoKbn, ChohyoID, KamokuNaibuID) VALUES ('0001', 1, '1', @p0, @p1)", chohyoID, KamokuNaibuID)
-                Exec(con, "UPDATE M_ZaiKanjoKamoku SET HojoShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", KamokuNaibuID)
-                Exec(con, "INSERT INTO M_ZaiHojoKamoku (JimushoID, NaibuID, KamokuNaibuID, HojoCode, HojoNaibuID, HojoName, HyojiName, KazeiKbn, ZeirituKbn, ZeiritsuHenkoKbn, InputKbn, SeikyuKbn, DeleteKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, @p0, '001', 1, N'テスト補助', N'テスト補助', 0, '0', '0', '0', '2', 0, 'zai01', '2026-04-01')", KamokuNaibuID)
-                job.Run("mnuMsHojoKamokuInput", Sub(screen)
-                                                    ChooseAccount(screen)
-                                                    DirectCast(screen.Controls.Find("btnKakuchoHojo", True).Single(), Button).PerformClick()
-                                                    Application.DoEvents()
-                                                End Sub)
+                For Each chohyoID As Integer In chohyoIDs
+                    Exec(con, "INSERT INTO M_ZaiFukaInfoShiyo (JimushoID, NaibuID, ChohyoID, MakeKbn, ChohyoKbn) VALUES ('0001', 1, @p0, '1', '1')", chohyoID)
+                Next
+                Exec(con, "INSERT INTO M_ZaiFukaInfoKamokuSettei (JimushoID, NaibuID, ChohyoKbn, ChohyoID, KamokuNaibuID) VALUES ('0001', 1, '1', @p0, @p1)", setOn, KamokuNaibuID)
+                If subAccount Then
+                    Exec(con, "UPDATE M_ZaiKanjoKamoku SET HojoShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", KamokuNaibuID)
+                    Exec(con, "INSERT INTO M_ZaiHojoKamoku (JimushoID, NaibuID, KamokuNaibuID, HojoCode, HojoNaibuID, HojoName, HyojiName, KazeiKbn, ZeirituKbn, ZeiritsuHenkoKbn, InputKbn, SeikyuKbn, DeleteKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, @p0, '001', 1, N'テスト補助', N'テスト補助', 0, '0', '0', '0', '2', 0, 'zai01', '2026-04-01')", KamokuNaibuID)
+                End If
+                For Each job As BMenuJob In jobs
+                    job.Run("mnuMsHojoKamokuInput", Sub(screen)
+                                                        ChooseAccount(screen)
+                                                        DirectCast(screen.Controls.Find("btnKakuchoHojo", True).Single(), Button).PerformClick()
+                                                        Application.DoEvents()
+                                                    End Sub)
+                Next
             Finally
                 Exec(con, "DELETE FROM M_ZaiKakuchoKanjoKus WHERE JimushoID = '0001' AND NaibuID = 1")
                 Exec(con, "DELETE FROM M_ZaiKakuchoHojoKus WHERE JimushoID = '0001' AND NaibuID = 1")
@@ -228,9 +260,25 @@ Public Class CMsHojoKamokuInputTests
                 PutBack(con, start)
             End Try
         End Using
-        Assert.Empty(job.Errors)
-        Assert.Equal("コード=001,科目・補助科目名=テスト補助," & columns, shown)
     End Sub
+
+    ''' <summary>Keys from the keyboard to the focused control ("~" Enter): each character's key down, then the character to where it left the focus.</summary>
+    Private Shared Sub Keyboard(ByVal screen As Form, ByVal keys As String)
+        Dim wndProc As Reflection.MethodInfo = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim focused As Func(Of Control) = Function() Descendants(screen).Last(Function(c) c.Focused)
+        For Each ch As Char In keys
+            Dim down As Message = Message.Create(focused().Handle, &H100, New IntPtr(If(ch = "~"c, CInt(System.Windows.Forms.Keys.Enter), AscW(Char.ToUpperInvariant(ch)))), IntPtr.Zero)
+            If focused().PreProcessControlMessage(down) <> PreProcessControlState.MessageProcessed Then
+                wndProc.Invoke(focused(), New Object() {down})
+                wndProc.Invoke(focused(), New Object() {Message.Create(focused().Handle, &H102, New IntPtr(If(ch = "~"c, 13, AscW(ch))), IntPtr.Zero)})
+            End If
+            Application.DoEvents()
+        Next
+    End Sub
+
+    Private Shared Function Descendants(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
+    End Function
 
     ''' <summary>Puts back account 131 (its tax kinds and sub-account settings as seeded), its sub-accounts and the history rows written since start.</summary>
     Private Shared Sub PutBack(ByVal con As SqlConnection, ByVal start As Date)
