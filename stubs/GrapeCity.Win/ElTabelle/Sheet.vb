@@ -453,6 +453,8 @@ Namespace GrapeCity.Win.ElTabelle
                     Return
                 End If
             End If
+            ' nor does an empty edit blank it (its value was set while the edit was open, as the era cell's KeyDown sets it)
+            If combo IsNot Nothing AndAlso s = "" AndAlso Not combo.Editable Then Return
             StoringEdit = True
             If TypeOf c.Editor Is Editors.NumberEditor Then
                 Dim d As Decimal
@@ -774,21 +776,28 @@ Namespace GrapeCity.Win.ElTabelle
             If CurrentRow = row AndAlso CurrentColumn = column AndAlso row < View.RowCount AndAlso column < View.ColumnCount AndAlso Not CanEnter(row, column) Then MoveBy(0, 1, True)
         End Sub
 
+        ''' <summary>The first cell of the merged range a view cell lies in (the cell itself if none)</summary>
+        Friend Overridable Function MergedFirst(ByVal row As Integer, ByVal column As Integer) As Point
+            Return New Point(column, row)
+        End Function
+
         ''' <summary>Moves the current cell by a key action</summary>
         Protected Sub MoveBy(ByVal rows As Integer, ByVal columns As Integer, ByVal wrap As Boolean)
             Dim r As Integer = CurrentRow + rows
             Dim c As Integer = CurrentColumn + columns
             If wrap Then
-                ' a move from cell to cell passes over the cells it can't enter
+                ' a move from cell to cell passes over the cells it can't enter, and, once on another row, over the cells
+                ' of a range merged from a row above (003's 受取手形: from the bank on to the branch below it)
                 For tries As Integer = 0 To View.ColumnCount * View.RowCount
                     If c >= View.ColumnCount Then c = 0 : r += 1
                     If c < 0 Then c = View.ColumnCount - 1 : r -= 1
-                    If r < 0 OrElse r >= View.RowCount OrElse CanEnter(r, c) Then Exit For
+                    If r < 0 OrElse r >= View.RowCount OrElse (CanEnter(r, c) AndAlso (r = CurrentRow OrElse MergedFirst(r, c).Y = r)) Then Exit For
                     c += Math.Sign(columns)
                 Next
             End If
             r = Math.Max(0, Math.Min(View.RowCount - 1, r))
             c = Math.Max(0, Math.Min(View.ColumnCount - 1, c))
+            Dim first As Point = MergedFirst(r, c) : r = first.Y : c = first.X
             View.EndEdit()
             If View.RowCount > 0 AndAlso View.ColumnCount > 0 Then View.CurrentCell = View(c, r)
         End Sub
@@ -951,21 +960,21 @@ Namespace GrapeCity.Win.ElTabelle
 
         Private ReadOnly m_MergedRanges As New List(Of Range)()
 
-        ''' <summary>Merges a range of cells (kept in the list of merged ranges; a one-row range is shown as one cell)</summary>
+        ''' <summary>Merges a range of cells (kept in the list of merged ranges, shown as one cell, entered at its first cell)</summary>
         Public Sub Merge(ByVal range As Range)
             m_MergedRanges.Add(range)
             RefreshView()
         End Sub
 
-        ''' <summary>A cell a merged range covers, past its first cell, is not entered by a move between cells</summary>
-        Friend Overrides Function CanEnter(ByVal row As Integer, ByVal column As Integer) As Boolean
-            Return MyBase.CanEnter(row, column) AndAlso Not m_MergedRanges.Any(Function(m) m.LeftColumn <= column AndAlso column <= m.RightColumn AndAlso m.TopRow <= row AndAlso row <= m.BottomRow AndAlso (m.LeftColumn <> column OrElse m.TopRow <> row))
+        Friend Overrides Function MergedFirst(ByVal row As Integer, ByVal column As Integer) As Point
+            Dim m As Range = m_MergedRanges.LastOrDefault(Function(r) r.TopRow <= row AndAlso row <= r.BottomRow AndAlso r.LeftColumn <= column AndAlso column <= r.RightColumn)
+            Return If(m Is Nothing, New Point(column, row), New Point(m.LeftColumn, m.TopRow))
         End Function
 
-        ''' <summary>Paints each cell of a merged one-row range as its part of one cell that shows the range's first cell</summary>
+        ''' <summary>Paints each cell of a merged range as its part of one cell that shows the range's first cell</summary>
         Private Sub PaintMerged(ByVal sender As Object, ByVal e As DataGridViewCellPaintingEventArgs)
             If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
-            Dim m As Range = m_MergedRanges.LastOrDefault(Function(r) r.TopRow = e.RowIndex AndAlso r.BottomRow = e.RowIndex AndAlso r.LeftColumn < r.RightColumn AndAlso r.LeftColumn <= e.ColumnIndex AndAlso e.ColumnIndex <= r.RightColumn)
+            Dim m As Range = m_MergedRanges.LastOrDefault(Function(r) r.TopRow <= e.RowIndex AndAlso e.RowIndex <= r.BottomRow AndAlso (r.LeftColumn < r.RightColumn OrElse r.TopRow < r.BottomRow) AndAlso r.LeftColumn <= e.ColumnIndex AndAlso e.ColumnIndex <= r.RightColumn)
             If m Is Nothing Then Return
             Dim bounds As Rectangle = e.CellBounds
             For c As Integer = m.LeftColumn To Math.Min(m.RightColumn, View.ColumnCount - 1)
@@ -973,8 +982,13 @@ Namespace GrapeCity.Win.ElTabelle
                 If c < e.ColumnIndex Then bounds.X -= View.Columns(c).Width
                 bounds.Width += View.Columns(c).Width
             Next
-            Dim first As DataGridViewCell = View(m.LeftColumn, e.RowIndex)
-            Dim selected As Boolean = View.CurrentCell IsNot Nothing AndAlso View.CurrentCell.RowIndex = e.RowIndex AndAlso View.CurrentCell.ColumnIndex >= m.LeftColumn AndAlso View.CurrentCell.ColumnIndex <= m.RightColumn
+            For r As Integer = m.TopRow To Math.Min(m.BottomRow, View.RowCount - 1)
+                If r = e.RowIndex OrElse Not View.Rows(r).Visible Then Continue For
+                If r < e.RowIndex Then bounds.Y -= View.Rows(r).Height
+                bounds.Height += View.Rows(r).Height
+            Next
+            Dim first As DataGridViewCell = View(m.LeftColumn, m.TopRow)
+            Dim selected As Boolean = View.CurrentCell IsNot Nothing AndAlso View.CurrentCell.RowIndex >= m.TopRow AndAlso View.CurrentCell.RowIndex <= m.BottomRow AndAlso View.CurrentCell.ColumnIndex >= m.LeftColumn AndAlso View.CurrentCell.ColumnIndex <= m.RightColumn
             e.Graphics.SetClip(e.CellBounds)
             Using back As New SolidBrush(If(selected, e.CellStyle.SelectionBackColor, e.CellStyle.BackColor)), line As New Pen(View.GridColor)
                 e.Graphics.FillRectangle(back, bounds)
@@ -1022,11 +1036,9 @@ Namespace GrapeCity.Win.ElTabelle
                 Return New Position(CurrentColumn, CurrentRow)
             End Get
             Set(value As Position)
+                Dim first As Point = MergedFirst(value.Row, value.Column) : value = New Position(first.X, first.Y)
                 ' a move the caller makes while the user is in the grid leaves the cell as the user's own move does
                 ' (LeaveCell, which may refuse it), where its handlers take in what was typed
-                ' a cell of a range merged over rows is the range's first cell
-                Dim m As Range = m_MergedRanges.LastOrDefault(Function(r) r.TopRow < r.BottomRow AndAlso r.LeftColumn <= value.Column AndAlso value.Column <= r.RightColumn AndAlso r.TopRow <= value.Row AndAlso value.Row <= r.BottomRow)
-                If m IsNot Nothing Then value = New Position(m.LeftColumn, m.TopRow)
                 If ContainsFocus AndAlso Not m_InLeaveCell AndAlso (value.Row <> CurrentRow OrElse value.Column <> CurrentColumn) _
                     AndAlso Not OnGridLeaveCell(CurrentRow, CurrentColumn, value.Row, value.Column) Then Return
                 MoveTo(value.Row, value.Column)
@@ -1157,6 +1169,14 @@ Namespace GrapeCity.Win.ElTabelle
                 Case ElTabelle.KeyAction.PreviousColumn : MoveBy(0, -1, False)
                 Case ElTabelle.KeyAction.ForwardCell, ElTabelle.KeyAction.Return : MoveBy(0, 1, True)
                 Case ElTabelle.KeyAction.BackwardCell : MoveBy(0, -1, True)
+                Case ElTabelle.KeyAction.MoveToNextColumnOrHome : MoveBy(0, 1, True)
+                Case ElTabelle.KeyAction.MoveToNextRowOrTop
+                    ' the row below the current cell (below its merged range), else the top of the next column
+                    Dim below As Integer = CurrentRow + 1
+                    For Each m As Range In m_MergedRanges.Where(Function(x) x.TopRow <= CurrentRow AndAlso CurrentRow <= x.BottomRow AndAlso x.LeftColumn <= CurrentColumn AndAlso CurrentColumn <= x.RightColumn)
+                        below = Math.Max(below, m.BottomRow + 1)
+                    Next
+                    If below < View.RowCount Then MoveBy(below - CurrentRow, 0, False) Else MoveBy(-CurrentRow, 1, True)
                 Case ElTabelle.KeyAction.EndEdit : EditState = False
                 Case ElTabelle.KeyAction.BeginEdit : EditState = True
                 Case ElTabelle.KeyAction.Cancel : View.CancelEdit() : EditState = False
@@ -1191,7 +1211,7 @@ Namespace GrapeCity.Win.ElTabelle
         ''' <summary>Copies the range's cells to the block starting at the destination: values, with
         ''' ValueAttributesAndLayout also editor, colours, lock and alignment; All carries those cell settings alone
         ''' (05-31's 行挿入 lays the settings of the row below onto its new blank row, then locks that row as blank); every mode
-        ''' also carries the merged ranges within the source (003's 預貯金, 受取手形 and 支払手形 lay their two-row template onto each
+        ''' also carries the merged ranges within the source (003's 預貯金, 受取手形, 支払手形 and 地代家賃 lay their two-row template onto each
         ''' sub-account's pair of rows)</summary>
         Public Sub Copy(ByVal source As Range, ByVal destination As Position, Optional ByVal mode As DataTransferMode = DataTransferMode.Data)
             Dim withStyle As Boolean = (mode = DataTransferMode.All OrElse mode = DataTransferMode.ValueAttributesAndLayout)

@@ -143,30 +143,8 @@ Public Class CMsHojoKamokuInputTests
                                     If f.Name = "frmZaiMsKakuchoHojoInput" OrElse f.Name = "frmZaiMsKakuchoHojoOutput" Then BMenuJob.Press(f, 9)
                                     Return False
                                 End Function)
-        Dim start As Date = Date.Now.AddMinutes(-1)
-        Using con As SqlConnection = Connection.Create("Pap05DB")
-            con.Open()
-            Try
-                Exec(con, "UPDATE M_ZaiBasicInfo SET UchiwakeshoShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1")
-                ' The statements 01-39's 帳表別設定 makes (the combo of the print screen lists them)
-                For Each chohyoID As Integer In {1, 2, 3, 4, 5, 6, 7, 9, 10, 11, 13, 18}
-                    Exec(con, "INSERT INTO M_ZaiFukaInfoShiyo (JimushoID, NaibuID, ChohyoID, MakeKbn, ChohyoKbn) VALUES ('0001', 1, @p0, '1', '1')", chohyoID)
-                Next
-                Exec(con, "INSERT INTO M_ZaiFukaInfoKamokuSettei (JimushoID, NaibuID, ChohyoKbn, ChohyoID, KamokuNaibuID) VALUES ('0001', 1, '1', 1, @p0)", KamokuNaibuID)
-                job.Run("mnuMsHojoKamokuInput", Sub(screen)
-                                                    ChooseAccount(screen)
-                                                    DirectCast(screen.Controls.Find("btnKakuchoHojo", True).Single(), Button).PerformClick()
-                                                    Application.DoEvents()
-                                                End Sub)
-            Finally
-                Exec(con, "DELETE FROM M_ZaiKakuchoKanjoKus WHERE JimushoID = '0001' AND NaibuID = 1")
-                Exec(con, "DELETE FROM M_ZaiKakuchoHojoKus WHERE JimushoID = '0001' AND NaibuID = 1")
-                Exec(con, "DELETE FROM M_ZaiFukaInfoKamokuSettei WHERE JimushoID = '0001' AND NaibuID = 1")
-                Exec(con, "DELETE FROM M_ZaiFukaInfoShiyo WHERE JimushoID = '0001' AND NaibuID = 1")
-                Exec(con, "UPDATE M_ZaiBasicInfo SET UchiwakeshoShiyoKbn = 0 WHERE JimushoID = '0001' AND NaibuID = 1")
-                PutBack(con, start)
-            End Try
-        End Using
+        ' The statements 01-39's 帳表別設定 makes (the combo of the print screen lists them)
+        OnStatement({1, 2, 3, 4, 5, 6, 7, 9, 10, 11, 13, 18}, 0, Sub() job.Run("mnuMsHojoKamokuInput", AddressOf PressKakuchoHojo))
         Assert.Empty(job.Errors)
         Dim book As String = IO.Directory.GetFiles(dir, "ZaiMsKakuchoHojoOutputEdit-*.xlsx").Except(before).SingleOrDefault()
         Assert.True(book IsNot Nothing, "no workbook was written: " & String.Join(" | ", job.Messages))
@@ -205,13 +183,7 @@ Public Class CMsHojoKamokuInputTests
                                     shown = String.Join(",", view.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText & If(CStr(view(c.Index, 0).FormattedValue) = "", "", "=" & CStr(view(c.Index, 0).FormattedValue))))
                                     Return False
                                 End Function)
-        OnStatement(chohyoID, 1, Sub()
-                                     job.Run("mnuMsHojoKamokuInput", Sub(screen)
-                                                                         ChooseAccount(screen)
-                                                                         DirectCast(screen.Controls.Find("btnKakuchoHojo", True).Single(), Button).PerformClick()
-                                                                         Application.DoEvents()
-                                                                     End Sub)
-                                 End Sub)
+        OnStatement({chohyoID}, 1, Sub() job.Run("mnuMsHojoKamokuInput", AddressOf PressKakuchoHojo))
         Assert.Empty(job.Errors)
         Assert.Equal("コード=001,科目・補助科目名=テスト補助," & columns, shown)
     End Sub
@@ -251,12 +223,10 @@ Public Class CMsHojoKamokuInputTests
                                     BMenuJob.Press(f, 12)
                                     Return True
                                 End Function)
-        OnStatement(chohyoID, 2, Sub()
+        OnStatement({chohyoID}, 2, Sub()
                                      For i As Integer = 1 To 2
                                          job.Run("mnuMsHojoKamokuInput", Sub(screen)
-                                                                             ChooseAccount(screen)
-                                                                             DirectCast(screen.Controls.Find("btnKakuchoHojo", True).Single(), Button).PerformClick()
-                                                                             Application.DoEvents()
+                                                                             PressKakuchoHojo(screen)
                                                                              BMenuJob.Press(screen, 12)
                                                                          End Sub)
                                      Next
@@ -272,18 +242,62 @@ Public Class CMsHojoKamokuInputTests
     End Sub
 
     ''' <summary>
-    ''' Runs the work with the statement set on 普通預金 as 01-39 sets it (付加情報 used, the statement made, 普通預金 on it) and
-    ''' 普通預金's sub-accounts switched on, count of them (001 テスト補助, 002 テスト補助2, ...); puts all back afterwards.
+    ''' 01-33 拡張補助 (as above) with 普通預金 set on 地代家賃, two rows a sub-account: a rent period typed by the screen's keys
+    ''' (property, landlord over its address, era key 5 (令和), year and month of start over end, summary; Enter between) is
+    ''' kept when the screen closes, shown again when it is opened again, and printed under its headings in the workbook.
     ''' </summary>
-    Private Shared Sub OnStatement(ByVal chohyoID As Integer, ByVal count As Integer, ByVal work As Action)
+    <Fact>
+    Public Sub RentPeriodTypedIsKeptAndPrinted()
+        Dim shown As String = Nothing
+        Dim typing As New BMenuJob(Function(f)
+                                       If f.Name = "frmZaiMsKakuchoHojoInput" Then Keyboard(f, "SHINJUKU 1~YAMADA~SHIBUYA 2~5~6~4~5~7~3~OFFICE~")
+                                       Return False
+                                   End Function)
+        Dim printing As New BMenuJob(Function(f)
+                                         If f.Name = "frmZaiMsKakuchoHojoInput" Then
+                                             Dim view As DataGridView = BMenuJob.GridView(f.Controls.Find("shtChidaiYachin", True).Single())
+                                             shown = String.Join(",", {2, 3, 5, 6, 8, 10}.SelectMany(Function(c) {view(c, 0).FormattedValue, view(c, 1).FormattedValue}))
+                                         End If
+                                         If f.Name = "frmZaiMsKakuchoHojoInput" OrElse f.Name = "frmZaiMsKakuchoHojoOutput" Then BMenuJob.Press(f, 9)
+                                         Return False
+                                     End Function)
+        Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "ReportPrint")
+        IO.Directory.CreateDirectory(dir)
+        Dim before As String() = IO.Directory.GetFiles(dir)
+        OnStatement({18}, 1, Sub()
+                                 For Each job As BMenuJob In {typing, printing}
+                                     job.Run("mnuMsHojoKamokuInput", AddressOf PressKakuchoHojo)
+                                 Next
+                             End Sub)
+        Assert.Empty(typing.Errors.Concat(printing.Errors))
+        Assert.Equal("SHINJUKU 1,,YAMADA,SHIBUYA 2,令和,令和,6,7,4,3,OFFICE,", shown)
+        Dim book As String = IO.Directory.GetFiles(dir, "ZaiMsKakuchoHojoOutputEdit-*.xlsx").Except(before).SingleOrDefault()
+        Assert.True(book IsNot Nothing, "no workbook was written: " & String.Join(" | ", printing.Messages))
+        Using xls As New ExcelCreator.XlsCreator()
+            xls.ReadBook(book)
+            ' under the headings of rows 5 and 6, the sub-account's rows: property (G8), period from (row 8) over to (row 9),
+            ' landlord (G10) over its address (G11), summary (I10)
+            Assert.Equal({"物件の所在地", "SHINJUKU 1", "支払対象期間", "(自)", "令和", "6", "4", "(至)", "令和", "7", "3", "貸主の名称・所在地", "YAMADA", "SHIBUYA 2", "摘要", "OFFICE"},
+                         "G5 G8 I5 I8 K8 L8 N8 I9 K9 L9 N9 G6 G10 G11 I6 I10".Split(" "c).Select(Function(r) xls.Cell(r).Str.Trim()))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Runs the work with 普通預金 set as 01-39 sets it on the first of the statements (付加情報 used, the statements made) and,
+    ''' where count is not 0, 普通預金's sub-accounts switched on, count of them (001 テスト補助, 002 テスト補助2, ...); puts all
+    ''' back afterwards.
+    ''' </summary>
+    Private Shared Sub OnStatement(ByVal chohyoIDs As Integer(), ByVal count As Integer, ByVal work As Action)
         Dim start As Date = Date.Now.AddMinutes(-1)
         Using con As SqlConnection = Connection.Create("Pap05DB")
             con.Open()
             Try
                 Exec(con, "UPDATE M_ZaiBasicInfo SET UchiwakeshoShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1")
-                Exec(con, "INSERT INTO M_ZaiFukaInfoShiyo (JimushoID, NaibuID, ChohyoID, MakeKbn, ChohyoKbn) VALUES ('0001', 1, @p0, '1', '1')", chohyoID)
-                Exec(con, "INSERT INTO M_ZaiFukaInfoKamokuSettei (JimushoID, NaibuID, ChohyoKbn, ChohyoID, KamokuNaibuID) VALUES ('0001', 1, '1', @p0, @p1)", chohyoID, KamokuNaibuID)
-                Exec(con, "UPDATE M_ZaiKanjoKamoku SET HojoShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", KamokuNaibuID)
+                For Each chohyoID As Integer In chohyoIDs
+                    Exec(con, "INSERT INTO M_ZaiFukaInfoShiyo (JimushoID, NaibuID, ChohyoID, MakeKbn, ChohyoKbn) VALUES ('0001', 1, @p0, '1', '1')", chohyoID)
+                Next
+                Exec(con, "INSERT INTO M_ZaiFukaInfoKamokuSettei (JimushoID, NaibuID, ChohyoKbn, ChohyoID, KamokuNaibuID) VALUES ('0001', 1, '1', @p0, @p1)", chohyoIDs(0), KamokuNaibuID)
+                If count > 0 Then Exec(con, "UPDATE M_ZaiKanjoKamoku SET HojoShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", KamokuNaibuID)
                 For i As Integer = 1 To count
                     Exec(con, "INSERT INTO M_ZaiHojoKamoku (JimushoID, NaibuID, KamokuNaibuID, HojoCode, HojoNaibuID, HojoName, HyojiName, KazeiKbn, ZeirituKbn, ZeiritsuHenkoKbn, InputKbn, SeikyuKbn, DeleteKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, @p0, @p1, @p2, @p3, @p3, 0, '0', '0', '0', '2', 0, 'zai01', '2026-04-01')",
                          KamokuNaibuID, i.ToString("000"), i, "テスト補助" & If(i = 1, "", i.ToString()))
@@ -345,6 +359,13 @@ Public Class CMsHojoKamokuInputTests
         Application.DoEvents()
         Return DirectCast(screen.Controls.Find("dgdHojoKamoku", True).Single(), JalnorexMultiRowSheetEx)
     End Function
+
+    ''' <summary>Chooses 131 (as ChooseAccount) and presses 拡張補助.</summary>
+    Private Shared Sub PressKakuchoHojo(ByVal screen As Form)
+        ChooseAccount(screen)
+        DirectCast(screen.Controls.Find("btnKakuchoHojo", True).Single(), Button).PerformClick()
+        Application.DoEvents()
+    End Sub
 
     Private Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)
         Using cmd As New SqlCommand(sql, con)
