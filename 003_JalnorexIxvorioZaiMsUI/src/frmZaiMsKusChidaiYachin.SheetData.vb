@@ -1,4 +1,3 @@
-Imports GrapeCity.Win.ElTabelle
 Imports GrapeCity.Win.ElTabelle.Editors
 
 ' Written for this build: the layout of shtChidaiYachin is the designer's .resx entry "shtChidaiYachin.Data", which the
@@ -14,12 +13,10 @@ Partial Public Class frmZaiMsKusChidaiYachin
     ''' <summary>地代家賃シートを2行1明細・11列(見出し・幅・年月の数値セル)で始めます</summary>
     Protected Overrides Sub OnLoad(ByVal e As EventArgs)
         Me.shtChidaiYachin.MaxRows = 2
-        frmZaiMsKakuchoHojoInput.LayKusSheet(Me.shtChidaiYachin, {"コード", "科目・補助科目名", "物件の所在地", "貸主の名称・所在地", "", "支払対象期間(自)・(至)", "年", "", "月", "", "摘要"}, {60, 130, 180, 180, 0, 150, 40, 0, 40, 0, 150})
+        frmZaiMsKakuchoHojoInput.LayKusSheet(Me.shtChidaiYachin, {"コード", "科目・補助科目名", "物件の所在地", "貸主の名称・所在地", "", "支払対象期間(自)・(至)", "年", "", "月", "", "摘要"}, {60, 130, 180, 180, 0, 150, 40, 0, 40, 0, 150},
+                                             {SheetColumn.Code, SheetColumn.Name, SheetColumn.BukkenAddress, SheetColumn.Tekiyo})
         Me.shtChidaiYachin.Columns(SheetColumn.TaishoKikanY).Editor = New NumberEditor()
         Me.shtChidaiYachin.Columns(SheetColumn.TaishoKikanM).Editor = New NumberEditor()
-        For Each merged As Integer In {SheetColumn.Code, SheetColumn.Name, SheetColumn.BukkenAddress, SheetColumn.Tekiyo}
-            Me.shtChidaiYachin.Merge(New Range(merged, 0, merged, 1))
-        Next
         MyBase.OnLoad(e)
         ' the era list Load makes holds, as each era cell's value, the index of its item (KeyDown stores 0 to 4 for 1 to 5)
         Dim eraList As SuperiorComboEditor = TryCast(Me.shtChidaiYachin(SheetColumn.TaishoKikanG, 0).Editor, SuperiorComboEditor)

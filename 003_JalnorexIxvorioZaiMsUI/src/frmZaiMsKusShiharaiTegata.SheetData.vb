@@ -6,11 +6,7 @@ Partial Public Class frmZaiMsKusShiharaiTegata
 
     ''' <summary>支払手形シートの4列に見出しと幅を付け、コード・名称・案内を2行に結合して始めます</summary>
     Protected Overrides Sub OnLoad(ByVal e As EventArgs)
-        frmZaiMsKakuchoHojoInput.LayKusSheet(Me.shtShiharaiTegata, {"コード", "科目・補助科目名", "案内", "支払銀行名・支店名"}, {60, 160, 50, 270})
-        ' code, name and 案内 stand once a sub-account, merged over its pair of rows (SetData copies the pair on)
-        For c As Integer = 0 To 2
-            Me.shtShiharaiTegata.Merge(New GrapeCity.Win.ElTabelle.Range(c, 0, c, 1))
-        Next
+        frmZaiMsKakuchoHojoInput.LayKusSheet(Me.shtShiharaiTegata, {"コード", "科目・補助科目名", "案内", "支払銀行名・支店名"}, {60, 160, 50, 270}, {0, 1, 2})
         MyBase.OnLoad(e)
     End Sub
 

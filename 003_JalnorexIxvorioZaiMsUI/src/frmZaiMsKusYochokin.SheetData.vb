@@ -6,11 +6,8 @@ Partial Public Class frmZaiMsKusYochokin
 
     ''' <summary>預貯金シートの7列に見出しと幅を付けて始めます</summary>
     Protected Overrides Sub OnLoad(ByVal e As EventArgs)
-        frmZaiMsKakuchoHojoInput.LayKusSheet(Me.shtYochokin, {"コード", "科目・補助科目名", "案内", "金融機関名・支店名", "種類", "口座番号", "摘要"}, {60, 160, 50, 200, 90, 120, 220})
-        ' A record's two rows are one cell in each column but the bank's (the template record, which SetData copies)
-        For Each column As Integer In {0, 1, 2, 4, 5, 6}
-            Me.shtYochokin.Merge(New GrapeCity.Win.ElTabelle.Range(column, 0, column, 1))
-        Next
+        frmZaiMsKakuchoHojoInput.LayKusSheet(Me.shtYochokin, {"コード", "科目・補助科目名", "案内", "金融機関名・支店名", "種類", "口座番号", "摘要"}, {60, 160, 50, 200, 90, 120, 220},
+                                             {0, 1, 2, 4, 5, 6}) ' a record's two rows are one cell in each column but the bank's
         MyBase.OnLoad(e)
     End Sub
 
