@@ -318,7 +318,7 @@ Public Class CMsHojoKamokuInputTests
     ''' character to where the focus went ("~" is Enter).</summary>
     Private Shared Sub Keyboard(ByVal screen As Form, ByVal typed As String)
         Dim wndProc As Reflection.MethodInfo = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Dim focused As Func(Of Control) = Function() Descendants(screen).Last(Function(c) c.Focused)
+        Dim focused As Func(Of Control) = Function() FtScreen.All(screen).Last(Function(c) c.Focused)
         For Each ch As Char In typed
             Dim target As Control = focused()
             Dim down As Message = Message.Create(target.Handle, &H100, New IntPtr(If(ch = "~"c, Keys.Enter, CType(AscW(ch), Keys))), IntPtr.Zero)
@@ -330,10 +330,6 @@ Public Class CMsHojoKamokuInputTests
             Application.DoEvents()
         Next
     End Sub
-
-    Private Shared Function Descendants(ByVal parent As Control) As IEnumerable(Of Control)
-        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
-    End Function
 
     ''' <summary>Puts back account 131 (its tax kinds and sub-account settings as seeded), its sub-accounts and the history rows written since start.</summary>
     Private Shared Sub PutBack(ByVal con As SqlConnection, ByVal start As Date)
