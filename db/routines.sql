@@ -3424,7 +3424,8 @@ GO
 -- (where it equals @BeforeKingaku, when given), its text (@BeforeTekiyo replaced by @AfterTekiyo wherever it stands, or
 -- set to @AfterTekiyo), its day of the month (where it equals @BeforeHi, when given) and its settlement kind take their
 -- @After values. @Mode 1 only shows the result: the vouchers as they would be, in the columns of C_ZaiTannitsuInfo; @Mode 0
--- also writes them (LastUpdateUserID @UpdateUserID). @KiKbn, @FromTsuki, @ToTsuki, @BeforeTsuki, @AfterTsuki are taken
+-- also writes them (LastUpdateUserID @UpdateUserID), with the client's exemption IsMenzei (as UP_ZaiFw2DenpyoSearch gives it)
+-- and ErrCode 0 that the preview (frmZaiSpIkkatsuChikanList) reads beside them (no voucher check is made here). @KiKbn, @FromTsuki, @ToTsuki, @BeforeTsuki, @AfterTsuki are taken
 -- and not used: the screen has chosen the vouchers, and a move to another month is left to it.
 CREATE PROCEDURE UP_ZaiSpSetIkkatsuChikan
     @JimushoID nvarchar(20),
@@ -3516,7 +3517,8 @@ IF @Mode = 0
          WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0
            AND CAST(D.SerialNumber AS nvarchar(20)) IN (SELECT S.Item FROM UF_FwkSplitText(@SerialNumber) AS S)) AS A
      WHERE M_ZaiShiwakeDenpyo.JimushoID = A.JimushoID AND M_ZaiShiwakeDenpyo.NaibuID = A.NaibuID AND M_ZaiShiwakeDenpyo.SerialNumber = A.SerialNumber;
-SELECT A.JimushoID, A.NaibuID, A.SerialNumber, A.DeleteKbn, A.KessanKbn, A.NaibuTorihikiKbn, A.InputSortNumber, A.DenpyoNumber, A.DenpyoDate, YEAR(A.DenpyoDate) AS DenpyoYear, MONTH(A.DenpyoDate) AS DenpyoMonth, DAY(A.DenpyoDate) AS DenpyoDay, A.KariKamokuNaibuID, A.KariHojoNaibuID, A.KariBumonNaibuID, KariK.KamokuCode AS KariKamokuCode, KariH.HojoCode AS KariHojoCode, KariB.BumonCode AS KariBumonCode, A.KariKingaku, A.KariInputKbn, A.KariZeiritsuKbn, A.KariKazeiKbn, A.KariSeikyuKbn, A.KashiKamokuNaibuID, A.KashiHojoNaibuID, A.KashiBumonNaibuID, KashiK.KamokuCode AS KashiKamokuCode, KashiH.HojoCode AS KashiHojoCode, KashiB.BumonCode AS KashiBumonCode, A.KashiKingaku, A.KashiInputKbn, A.KashiZeiritsuKbn, A.KashiKazeiKbn, A.KashiSeikyuKbn, A.Kingaku, A.Tekiyo, A.KakuninMarkNaibuID, A.InputStyleKbn, A.ModeKbn, A.TokureiName, A.IsZeigakuOverWrite, A.IsZeigakuDenpyoOmit
+SELECT A.JimushoID, A.NaibuID, A.SerialNumber, A.DeleteKbn, A.KessanKbn, A.NaibuTorihikiKbn, A.InputSortNumber, A.DenpyoNumber, A.DenpyoDate, YEAR(A.DenpyoDate) AS DenpyoYear, MONTH(A.DenpyoDate) AS DenpyoMonth, DAY(A.DenpyoDate) AS DenpyoDay, A.KariKamokuNaibuID, A.KariHojoNaibuID, A.KariBumonNaibuID, KariK.KamokuCode AS KariKamokuCode, KariH.HojoCode AS KariHojoCode, KariB.BumonCode AS KariBumonCode, A.KariKingaku, A.KariInputKbn, A.KariZeiritsuKbn, A.KariKazeiKbn, A.KariSeikyuKbn, A.KashiKamokuNaibuID, A.KashiHojoNaibuID, A.KashiBumonNaibuID, KashiK.KamokuCode AS KashiKamokuCode, KashiH.HojoCode AS KashiHojoCode, KashiB.BumonCode AS KashiBumonCode, A.KashiKingaku, A.KashiInputKbn, A.KashiZeiritsuKbn, A.KashiKazeiKbn, A.KashiSeikyuKbn, A.Kingaku, A.Tekiyo, A.KakuninMarkNaibuID, A.InputStyleKbn, A.ModeKbn, A.TokureiName, A.IsZeigakuOverWrite, A.IsZeigakuDenpyoOmit,
+       CAST(CASE WHEN KI.KazeiKbn = '0' AND ISNULL(BI.MenzeiShohizeiCalcKbn, 0) = 0 THEN 1 ELSE 0 END AS bit) AS IsMenzei, 0 AS ErrCode
   FROM (SELECT D.JimushoID,
                D.NaibuID,
                D.SerialNumber,
@@ -3565,6 +3567,8 @@ SELECT A.JimushoID, A.NaibuID, A.SerialNumber, A.DeleteKbn, A.KessanKbn, A.Naibu
   LEFT JOIN M_ZaiHojoKamoku AS KashiH ON KashiH.JimushoID = A.JimushoID AND KashiH.NaibuID = A.NaibuID AND KashiH.KamokuNaibuID = A.KashiKamokuNaibuID AND KashiH.HojoNaibuID = A.KashiHojoNaibuID
   LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS KariB ON KariB.JimushoID = A.JimushoID AND KariB.NaibuID = A.NaibuID AND KariB.BumonNaibuID = A.KariBumonNaibuID
   LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS KashiB ON KashiB.JimushoID = A.JimushoID AND KashiB.NaibuID = A.NaibuID AND KashiB.BumonNaibuID = A.KashiBumonNaibuID
+  LEFT JOIN M_CmmKomonsakiInfo AS KI ON KI.JimushoID = A.JimushoID AND KI.NaibuID = A.NaibuID
+  LEFT JOIN M_ZaiBasicInfo AS BI ON BI.JimushoID = A.JimushoID AND BI.NaibuID = A.NaibuID
  ORDER BY A.DenpyoDate, A.InputSortNumber, A.SerialNumber;
 GO
 
@@ -3653,8 +3657,12 @@ GO
 -- it), sides by their @...KariKashiKbn as for departments; the check mark; internal transactions (@NaibuTorihikiKbn '1'
 -- without, '2' only them); deleted vouchers (@DeleteKbn '0' live, '1' both, '2' deleted), as 031 ZaiFw2DenpyoSearchLogic
 -- words the same conditions for its count. Ordered by date and entry order (@SortNumberKbn '0') or by voucher number ('1').
--- The note, import, special-case and 30,000-yen conditions and the tax-voucher switches are taken and not used (the
--- vouchers here hold no note or tax-included amount).
+-- With @IsZeinukiOmitSeparate (the prints: 084 振替伝票, 046 仕訳日記帳, 028 証憑保存帳) a voucher that keeps its outside tax
+-- stands as V_ZaiShiwakeDenpyoOutput gives it, its tax a row of its own (IsZeinukiSeparation 1, as 031's department journal
+-- reads that view); without it (the screens) the voucher as stored. ZeiritsuValidDate is the date the rates are taken at
+-- (the voucher's date; 13-33 takes the latest of its vouchers for the tax settings).
+-- The note, import, special-case and 30,000-yen conditions and the tax-included voucher switch @ZeiDenpyoKbn are taken and
+-- not used (the vouchers here hold no note or tax-included amount).
 CREATE PROCEDURE UP_ZaiFw2DenpyoSearch
     @JimushoID nvarchar(20), @NaibuID int, @IsZeinukiOmitSeparate bit, @ZeiDenpyoKbn bit, @SortNumberKbn nvarchar(2), @SearchJyokenKbn bit,
     @DenpyoDateYearFrom int, @DenpyoDateMonthFrom int, @DenpyoDateDayFrom int, @DenpyoDateYearTo int, @DenpyoDateMonthTo int, @DenpyoDateDayTo int,
@@ -3709,8 +3717,12 @@ SELECT D.JimushoID, D.NaibuID, D.SerialNumber, D.DeleteKbn, D.KessanKbn, D.Naibu
        CASE WHEN KashiZ.Zeiritsu <> 0 OR D.KashiZeiritsuKbn = '9' THEN REPLACE(REPLACE(KashiZ.ZeiritsuName, '0%', '%'), '.0%', '%') ELSE '' END AS KashiGedanZeiritsuKbnName,
        T.KiKbn AS KiKbn,
        T.Tsukisu AS Tsukisu,
-       CAST(CASE WHEN KI.KazeiKbn = '0' AND ISNULL(BI.MenzeiShohizeiCalcKbn, 0) = 0 THEN 1 ELSE 0 END AS bit) AS IsMenzei
-  FROM M_ZaiShiwakeDenpyo AS D
+       CAST(CASE WHEN KI.KazeiKbn = '0' AND ISNULL(BI.MenzeiShohizeiCalcKbn, 0) = 0 THEN 1 ELSE 0 END AS bit) AS IsMenzei,
+       D.IsZeinukiSeparation, CAST(D.DenpyoDate AS datetime) AS ZeiritsuValidDate
+  FROM (SELECT M.*, CAST(0 AS bit) AS IsZeinukiSeparation FROM M_ZaiShiwakeDenpyo AS M WHERE ISNULL(@IsZeinukiOmitSeparate, 0) = 0
+        UNION ALL
+        SELECT JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, NaibuTorihikiKbn, InputSortNumber, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariBumonNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, KashiKamokuNaibuID, KashiHojoNaibuID, KashiBumonNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, KakuninMarkNaibuID, InputStyleKbn, ModeKbn, KariShohizeiSeikyuKbn, KashiShohizeiSeikyuKbn, RowVersion, LastUpdateUserID, LastUpdateTime, TokureiName, IsZeigakuOverWrite, IsZeigakuDenpyoOmit, IsZeinukiSeparation
+          FROM V_ZaiShiwakeDenpyoOutput WHERE @IsZeinukiOmitSeparate = 1) AS D
   LEFT JOIN UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, 1) AS T ON CAST(D.DenpyoDate AS datetime) BETWEEN T.KikanFrom AND T.KikanTo
         AND ((T.Tsukisu = 13 AND T.KiKbn = 1 AND D.KessanKbn = '2') OR (NOT (T.Tsukisu = 13 AND T.KiKbn = 1) AND ISNULL(D.KessanKbn, '0') <> '2'))
   LEFT JOIN M_CmmKomonsakiInfo AS KI ON KI.JimushoID = D.JimushoID AND KI.NaibuID = D.NaibuID
@@ -3757,7 +3769,7 @@ SELECT D.JimushoID, D.NaibuID, D.SerialNumber, D.DeleteKbn, D.KessanKbn, D.Naibu
         OR (ISNULL(@SeikyuKariKashiKbn, '0') NOT IN ('1', '2', '3') AND (((CASE WHEN ISNULL(D.KariSeikyuKbn, '') = @SeikyuKbn THEN '0' ELSE '1' END = CASE WHEN @SeikyuMatchKbn = '1' THEN '1' ELSE '0' END)) OR ((CASE WHEN ISNULL(D.KashiSeikyuKbn, '') = @SeikyuKbn THEN '0' ELSE '1' END = CASE WHEN @SeikyuMatchKbn = '1' THEN '1' ELSE '0' END)))))
    AND (ISNULL(@KakuninMarkNaibuID, 0) <= 0 OR D.KakuninMarkNaibuID = @KakuninMarkNaibuID)
    AND (ISNULL(@NaibuTorihikiKbn, '') NOT IN ('1', '2') OR ISNULL(D.NaibuTorihikiKbn, 0) = CASE @NaibuTorihikiKbn WHEN '2' THEN 1 ELSE 0 END)
- ORDER BY CASE WHEN @SortNumberKbn = '1' THEN D.DenpyoNumber ELSE 0 END, CAST(D.DenpyoDate AS datetime), D.InputSortNumber, D.SerialNumber
+ ORDER BY CASE WHEN @SortNumberKbn = '1' THEN D.DenpyoNumber ELSE 0 END, CAST(D.DenpyoDate AS datetime), D.InputSortNumber, D.SerialNumber, D.IsZeinukiSeparation
 GO
 
 
@@ -3777,7 +3789,9 @@ GO
 -- follows it). Accounts: all (@OutPutKamoku 0), the
 -- code range @JiKamokuCodeFrom-To with the sub-account codes at its ends (1), or the listed @JiShiteiKamoku/Hojo (2);
 -- departments within @JiBumonCodeFrom-To when given (per department, 3 and 4, only the sides that name a department of the
--- client: 060 frmZaiBmMotochoOutput builds a page per department). Zandaka is left to the caller; the colour, total-transfer and
+-- client: 060 frmZaiBmMotochoOutput builds a page per department); per sub-account (2) only the accounts that use
+-- sub-accounts (HojoShiyoKbn), as the sub-ledger's totals list them (046 ZaiGtMotochoLogic.5.vb) and the cash book takes
+-- this list only for such accounts (ZaiGtSuitochoOutputCreateLogic). Zandaka is left to the caller; the colour, total-transfer and
 -- @outputKbn switches are taken and not used.
 -- A voucher that keeps its outside tax (IsZeigakuDenpyoOmit, a side of InputKbn 1, none of 2) stands as 046
 -- ZaiGtMotochoLogic.CreateTannitsuToMotocho(.6.vb) / CreateTannitsuToMotochoZeigakuShiwake(.7.vb) make its rows: the side of
@@ -3915,6 +3929,7 @@ Line AS (
        AND (ISNULL(@JiBumonCodeFrom, '') = '' OR B.BumonCode >= @JiBumonCodeFrom)
        AND (ISNULL(@JiBumonCodeTo, '') = '' OR B.BumonCode <= @JiBumonCodeTo)
        AND (@syoriKbn NOT IN (3, 4) OR B.BumonNaibuID IS NOT NULL)
+       AND (@syoriKbn <> 2 OR K.HojoShiyoKbn = 1)
 ),
 Result AS (
     SELECT 1 AS Syubetsu, L.JiKamokuNaibuID, L.GHojo, L.GBumon, CASE WHEN @syoriKbn = 4 THEN L.GTsuki ELSE P.FromTsukisu END AS Tsukisuu,

@@ -606,6 +606,9 @@ INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, 
 -- cash-book input and the trial-balance sheet of the journal screens list them (046 ZaiGtShiwakeNikkichoOutputCreateLogic,
 -- 083 frmZaiSwSuitochoInput, 084 ZaiSwShisanhyoKanjoShukeiLogic read "RangeGenkin")
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeGenkin', N'11', N'0', N'zai01', N'2026-04-01');
+-- the cash account itself (084 ZaiSwFurikaeDenpyoOutputCreateLogic merges a slip's cash lines by it and reads it for every
+-- voucher of more than one line, such as one whose outside tax stands on a line of its own; 068's bank mapping offers it)
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'Genkin', N'11', N'0', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeYokin', N'12', N'0', N'zai01', N'2026-04-01');
 -- the cash-and-deposits block of the closing statements (032 ZaiKsCreateChukanKessanBusinessLogic.ProcSosai drops the
 -- balance-sheet lines under its element other than the cash and deposit lines; with no such element every balance-sheet

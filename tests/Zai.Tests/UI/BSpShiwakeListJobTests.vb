@@ -50,6 +50,48 @@ Public Class BSpShiwakeListJobTests
         Assert.Equal("4|20|111|現金|4,321", first)
     End Sub
 
+    ''' <summary>
+    ''' 13-33's F7 一括置換 over April's list: 摘要 GENKIN typed as the text to replace and CASH as its replacement, 置換確認,
+    ''' then 置換 on the preview and Yes: the screen opens without an error and the voucher's text is CASH uriage.
+    ''' </summary>
+    <Fact>
+    Public Sub F7ReplacesTheTypedText()
+        Dim tekiyo As Object = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    Select Case f.Name
+                                        Case "frmZaiSpTsukiShitei"
+                                            DirectCast(f.Controls.Find("uclFromDenpyoMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                            DirectCast(f.Controls.Find("uclToDenpyoMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                            DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
+                                        Case "frmZaiSpIkkatsuChikan"
+                                            f.Controls.Find("txtFromTekiyo", True).Single().Text = "GENKIN"
+                                            f.Controls.Find("txtToTekiyo", True).Single().Text = "CASH"
+                                            DirectCast(f.Controls.Find("btnChikan", True).Single(), Button).PerformClick()
+                                        Case "frmZaiSpIkkatsuChikanList"
+                                            DirectCast(f.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                        Case Else
+                                            Return BMenuJob.Yes(f)
+                                    End Select
+                                    Return True
+                                End Function)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku, Tekiyo) VALUES (@p0, @p1, @p2, 0, '0', @p3, 2, 5000, 5, 5000, 5000, N'GENKIN uriage')",
+                     "0001", 1, 99433, New Date(2026, 4, 20))
+                job.Run("mnuSpShiwakeList", Sub(screen) BMenuJob.Press(screen, 7))
+                Using cmd As New SqlCommand("SELECT Tekiyo FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99433", con)
+                    tekiyo = cmd.ExecuteScalar()
+                End Using
+            Finally
+                Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = @p0 AND NaibuID = @p1 AND SerialNumber = @p2", "0001", 1, 99433)
+            End Try
+        End Using
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.DoesNotContain(job.Messages, Function(m) m.Contains("が発生しました"))
+        Assert.True("CASH uriage" = CStr(tekiyo), CStr(tekiyo) & "; messages: " & String.Join(" | ", job.Messages))
+    End Sub
+
     Private Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)
         Using cmd As New SqlCommand(sql, con)
             For i As Integer = 0 To values.Length - 1

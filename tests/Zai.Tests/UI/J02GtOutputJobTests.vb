@@ -47,6 +47,9 @@ Public Class J02GtOutputJobTests
         Assert.NotNull(result.Text)
         Assert.Contains("J02売上", result.Text)
         Assert.Contains("110,000", result.Text)
+        ' The tax the voucher keeps out stands on a line of its own, and the total holds it (121,000 as the ledger).
+        Assert.Matches(New Regex("KashiKanjoKamokuName4\(\d+\): 仮受消費税"), result.Text)
+        Assert.Matches(New Regex("Kingaku\(\d+\): +121,000"), result.Text)
     End Sub
 
     <Fact>

@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Reflection
+Imports System.Text.RegularExpressions
 Imports Jalnorex.Ixvorio.Zai.Fw.Data
 Imports Jalnorex.Ixvorio.Zai.Fw.UI
 Imports Jalnorex.Ixvorio.Zai.Sw.UI
@@ -63,6 +64,19 @@ Namespace UI
                                     SingleOrDefault(Function(t) t.StartsWith("Report: ZaiSwFurikaeDenpyoOutputEdit"))
             Assert.True(printed IsNot Nothing, "no transfer slip was printed")
             Assert.Contains("8,642", printed)
+        End Sub
+
+        ''' <summary>
+        ''' F9 for April over a voucher that keeps its outside tax (税額仕訳入力を省略: 普通預金 110,000 to 売上高, tax 11,000):
+        ''' the slip prints the tax on a line of its own, 普通預金 11,000 to 仮受消費税, beside the 110,000.
+        ''' </summary>
+        <Fact>
+        Public Sub F9PrintsTheOmittedTaxOnALineOfItsOwn()
+            Dim result = J02GtOutputJobTests.Print("mnuSwFurikaeDenpyoOutput", "ZaiSwFurikaeDenpyoOutputEdit", "uclFromOutputMonth uclToOutputMonth")
+            Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
+            Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
+            Assert.Matches(New Regex("KashiKamokuName\d\(\d\)C: 仮受消費税"), result.Text)
+            Assert.Matches(New Regex("KashiKingaku\d\(\d\): +11,000"), result.Text)
         End Sub
 
     End Class

@@ -8,6 +8,7 @@ Namespace UI
     ''' 当期 / 翌期 options set the period both month boxes read their months from — the current
     ''' period (KiKbn.Toki) for 当期, the next one (Yokuki) for 翌期.
     ''' </summary>
+    <Collection("Database")>
     Public Class M5GtHojoMotochoTests
 
         <Fact>
@@ -31,6 +32,18 @@ Namespace UI
             Assert.Equal(ZaiFwConst.KiKbn.Yokuki, nextKbn)
             Assert.Equal(ZaiFwConst.KiKbn.Toki, fromKbn)
             Assert.Equal(ZaiFwConst.KiKbn.Toki, toKbn)
+        End Sub
+
+        ''' <summary>
+        ''' 02-53 F9 for April with no account that uses sub-accounts (the seed's), over April's voucher 普通預金 / 売上高:
+        ''' the screen says there is nothing to print (answered No to the empty form) and prints no account's ledger.
+        ''' </summary>
+        <Fact>
+        Public Sub NoAccountWithSubAccountsLeavesNothingToPrint()
+            Dim result = J02GtOutputJobTests.Print("mnuGtHojoMotochoOutput", "ZaiGtHojoMotochoOutputEditControl", "uclFromOutputMonth uclToOutputMonth", answer:=AddressOf BMenuJob.No)
+            Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors))
+            Assert.Contains(result.Messages, Function(m) m.Contains("出力するデータがありません。"))
+            Assert.Null(result.Text)
         End Sub
 
     End Class
