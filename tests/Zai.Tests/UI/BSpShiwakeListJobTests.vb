@@ -51,8 +51,9 @@ Public Class BSpShiwakeListJobTests
     End Sub
 
     ''' <summary>
-    ''' 13-33's F7 一括置換 over April's list: 摘要 GENKIN typed as the text to replace and CASH as its replacement, 置換確認,
-    ''' then 置換 on the preview and Yes: the screen opens without an error and the voucher's text is CASH uriage.
+    ''' 13-33's F7 一括置換 over April's list: 摘要 GENKIN put in the text to replace and CASH in its replacement (the boxes'
+    ''' text; keys sent to them one by one are not taken here), 置換確認, then 置換 on the preview and Yes: the screen opens
+    ''' without an error and the voucher's text is CASH uriage.
     ''' </summary>
     <Fact>
     Public Sub F7ReplacesTheTypedText()
