@@ -300,11 +300,16 @@ Public Class frmZaiKb2GyosekiSuii
         FillMonths(SonnekiMonths(1, Math.Min(12, tsukisu), kessanShiwake).Select(AddressOf UriageRieki).ToList(), d.RuikeiData.Tables(0), "RuikeiTokiKingaku")
     End Sub
 
-    ''' <summary>業績推移表(075)の項目: 損益の最初の行(売上高)と利益の合計の行(科目の行でない行)</summary>
-    Private Shared Function UriageRieki(ByVal month As DataTable) As DataTable
+    ''' <summary>
+    ''' 業績推移表(075)の五つの項目: 損益の最初の行(売上高)と利益の合計科目(売上総利益・営業損益・経常損益・当期純損益)の行
+    ''' (帳票は五行を読みます。販売費及び一般管理費のような費用の合計の行は入れません)
+    ''' </summary>
+    Private Function UriageRieki(ByVal month As DataTable) As DataTable
+        Dim gateway As New Jalnorex.Ixvorio.Zai.Fw.UI.ServiceGateway.ZaiFwGokeiKamokuLogicGW()
+        Dim rieki As List(Of String) = {"UriageSoSoneki", "EigyoSonneki", "KeijoSoneki", "TokiJunsoneki"}.SelectMany(Function(id) gateway.GetGokeiKamokuDataByYosoShikibetsuID(Me.UserContext, id).M_ZaiGokeiKamoku.Select(Function(g) g.HyojiName)).ToList()
         Dim result As DataTable = month.Clone()
         For Each row As DataRow In month.Rows
-            If result.Rows.Count = 0 OrElse row("GyoKbn").ToString() <> "0" Then result.ImportRow(row)
+            If result.Rows.Count = 0 OrElse (row("GyoKbn").ToString() <> "0" AndAlso rieki.Contains(row("KamokuName").ToString())) Then result.ImportRow(row)
         Next
         Return result
     End Function

@@ -1964,6 +1964,12 @@ INSERT INTO M_ZaiChohyoName (JimushoID, ChohyoNumber, ChohyoName, LastUpdateUser
 -- 'M' (minus), as the detailed-output settings write it (019 frmZaiSpShosaiSettei.3.vb:186); the seeded ones all add.
 UPDATE M_ZaiKanjoKamoku SET TotalSeifuKbn = N'P' WHERE JimushoID = N'0001' AND NaibuID = 1;
 UPDATE M_ZaiGokeiKamoku SET SeifuKbn = N'P' WHERE JimushoID = N'0001' AND NaibuID = 1;
+-- A total whose side differs from its parent total's subtracts (its own-signed change counts against the parent, as the
+-- department outputs add a total into its parent by this sign: 031 ZaiFw2ZandakaLogic.AddGokeiBumonZandakaInfo): the
+-- debit totals 売上原価 and 販売費及び一般管理費 in the credit profit totals 売上総利益 and 営業損益.
+UPDATE M_ZaiGokeiKamoku SET SeifuKbn = N'M' WHERE JimushoID = N'0001' AND NaibuID = 1
+   AND EXISTS (SELECT 1 FROM M_ZaiGokeiKamoku AS P WHERE P.JimushoID = M_ZaiGokeiKamoku.JimushoID AND P.NaibuID = M_ZaiGokeiKamoku.NaibuID
+                  AND P.GokeiNaibuID = M_ZaiGokeiKamoku.ShukeisakiNaibuID AND P.KariKashiKbn <> M_ZaiGokeiKamoku.KariKashiKbn);
 
 -- A second client of the office, a branch (支店) of the first, for 13-31 本支店合併 (mnuSpHonshiten): its client-select
 -- dialog lists the office's other clients with the same account system whose row of M_CmmKomonsakiShoriKbn uses this

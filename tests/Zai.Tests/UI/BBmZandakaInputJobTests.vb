@@ -123,14 +123,16 @@ Public Class BBmZandakaInputJobTests
 
     ''' <summary>
     ''' 出力指示 (F9) of 05-37 from its menu button, after the department code is typed: the print dialog's 月別 (April) or
-    ''' 連月, PDF and 印刷 (F9) print the department's April voucher (支払手数料 6,161) on the balance list
+    ''' 連月, PDF and 印刷 (F9) print the department's April voucher (支払手数料 6,161), and its profit totals (営業損益) as its
+    ''' April sale of 110,000 less that cost, 103,839 (the totals added the cost while the seed gave every total the sign P), on
+    ''' the balance list
     ''' (ZaiBmZandakaTangetsuOutputEdit / ZaiBmZandakaRengetsuOutputEdit, which no part held; the department balances'
     ''' function gave no KariKashiKbn, and the SQL stand-in answered its query with "Internal connection fatal error").
     ''' </summary>
     <Theory>
-    <InlineData("optOutputStyle0", "ZaiBmZandakaTangetsuOutputEdit", "TogetsuZandaka: 6,161")>
-    <InlineData("optOutputStyle1", "ZaiBmZandakaRengetsuOutputEdit", "Zandaka1: 6,161")>
-    Public Sub PrintListsTheDepartmentsBalance(style As String, report As String, amount As String)
+    <InlineData("optOutputStyle0", "ZaiBmZandakaTangetsuOutputEdit", "TogetsuZandaka: 6,161", "TogetsuZandaka: 103,839")>
+    <InlineData("optOutputStyle1", "ZaiBmZandakaRengetsuOutputEdit", "Zandaka1: 6,161", "Zandaka1: 103,839")>
+    Public Sub PrintListsTheDepartmentsBalance(style As String, report As String, amount As String, profit As String)
         Dim reports As String() = Nothing
         Dim job As New BMenuJob(Function(f)
                                     If Not f.Controls.Find(style, True).Any() Then Return False
@@ -147,6 +149,9 @@ Public Class BBmZandakaInputJobTests
                     Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, @p0, 'B37', N'B37部門', '', '0', '0', '0', '0', 1)", BumonNaibuID)
                     Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 7, @p0, 6161, 1, 6161, 6161)",
                             BumonNaibuID, New Date(2026, 4, 20))
+                    ' the department's sale (売上高 110,000), from which its profit totals take the expense
+                    Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiBumonNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0 + 1, 0, '0', @p1, 1, 110000, 5, @p0, 110000, 110000)",
+                            BumonNaibuID, New Date(2026, 4, 10))
                     reports = Printed.Reports(report, Sub() job.Run("mnuBmZandakaInput", Sub(screen)
                                                                                              Dim code As Control = screen.Controls.Find("uclBumonCode", True).Single()
                                                                                              J02SwJobTests.TypeInto(code, "B37")
@@ -154,7 +159,7 @@ Public Class BBmZandakaInputJobTests
                                                                                              BMenuJob.Press(screen, 9)
                                                                                          End Sub))
                 Finally
-                    Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", BumonNaibuID)
+                    Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (@p0, @p0 + 1)", BumonNaibuID)
                     Db.Exec("DELETE FROM M_ZaiBumonKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID)
                     Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID)
                 End Try
@@ -164,6 +169,8 @@ Public Class BBmZandakaInputJobTests
         Assert.Contains("BumonName: B37部門", text)
         Assert.Contains("KamokuName: 支払手数料", text)
         Assert.Contains(amount, text)
+        ' the profit totals less the expense (the sale's 110,000 less 6,161), not with it added
+        Assert.Matches("KamokuName: 営業損益\r?\n(?:(?!.*KamokuName).*\r?\n)*?.*" & profit, text)
         Assert.Empty(Printed.PastTheEdge(text))
     End Sub
 

@@ -59,6 +59,41 @@ Public Class Kb2GraphJobTests
         Assert.DoesNotMatch(" \d+:\d\d:\d\d\r?\n", text)
     End Sub
 
+    ''' <summary>
+    ''' 業績推移図 with a 販管費 voucher (支払手数料 20,000 in April) beside September's sale: F9, F10, PDF and F9 print the
+    ''' five items the report lays out, 売上高 and the profit totals: 当期純損益 110,000 in September, 90,000 to September (the
+    ''' 販売費及び一般管理費 total, a sixth line, ran the report past its slots: "Index was outside the bounds of the array.",
+    ''' no file).
+    ''' </summary>
+    <Fact>
+    Public Sub GyosekiSuiiPrintsItsFiveItemsBesideAnExpense()
+        Dim reports As String() = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiKb2GraphPrint" Then Return False
+                                    DirectCast(f.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                    BMenuJob.Press(f, 9)
+                                    Return False
+                                End Function)
+        KcBasicCheckJobTests.WithSales(Sub()
+                                           Try
+                                               Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 8800982, 0, '0', @p0, 7, 20000, 2, 20000, 20000)", New Date(2026, 4, 15))
+                                               reports = Printed.Reports("ZaiKbGyosekiSuiiOutputEdit", Sub() job.Run("mnuKb2GyosekiSuii", Sub(screen)
+                                                                                                                                          DirectCast(screen.Controls.Find("uclShiteiTsuki", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 9
+                                                                                                                                          BMenuJob.Press(screen, 9)
+                                                                                                                                          BMenuJob.Press(screen, 10)
+                                                                                                                                      End Sub))
+                                           Finally
+                                               Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 8800982")
+                                           End Try
+                                       End Sub)
+        Dim text As String = Assert.Single(reports)
+        Assert.Contains("KamokuName#05: 当期純損益", text)
+        Assert.Contains("KamokuName#10: 当期純損益", text)
+        Assert.DoesNotContain("販売費及び一般管理費", text)
+        Assert.Matches("Kingaku06#05: +110,000", text)
+        Assert.Matches("Kingaku06#10: +90,000", text)
+    End Sub
+
     ''' <summary>The screen's charts</summary>
     Private Shared Function Charts(ByVal parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) If(c.GetType().Name = "ZaiKb2Chart", {c}, Charts(c)))
