@@ -63,7 +63,7 @@ Public Class BBmRengetsuYosanKanriJobTests
     ''' 05-31/05-32 store them, 支払手数料 allocated by basis 1 (配賦率指定) at 100 % as 05-35 stores it (a fraction, 1), and an
     ''' April voucher of 20,000 on 961 typed on 02-31 and saved as the screen closes (no balance typed on 05-37: the save keeps
     ''' the department balances, which 05-54 looks for, from the vouchers). April typed, PDF chosen, F9 prints 支払手数料 with
-    ''' 961's own 20,000 and the 20,000 allocated to 962, each at 100 %.
+    ''' 961's own 20,000 and the 20,000 allocated to 962, each at 100 %, and the profit totals (営業損益) at -20,000.
     ''' </summary>
     <Fact>
     Public Sub AllocationStatementPrintsTheCommonCostAndItsAllocation()
@@ -108,6 +108,8 @@ Public Class BBmRengetsuYosanKanriJobTests
         For Each shown As String In {"txtKikan: 令和8年4月分　（令和8年4月1日～令和9年3月31日）", "lblKingaku1: 共通部門", "lblKingaku2: 営業部門", "KamokuName: 支払手数料", "Kingaku1: 20,000", "Haifuritsu1: 100.00", "Kingaku2: 20,000", "Haifuritsu2: 100.00"}
             Assert.Contains(shown, text)
         Next
+        ' the profit totals lowered by the cost (they rose by it while the seed gave the cost totals the sign P)
+        Assert.Matches("KamokuName: 営業損益\r?\n(?:(?!.*KamokuName).*\r?\n)*?.*Kingaku2: -20,000", text)
     End Sub
 
     ''' <summary>
