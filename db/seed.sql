@@ -841,6 +841,12 @@ INSERT INTO M_ZaiKazeiKbnSettei (JimushoID, SearchKariYoso1, SearchKariShikibets
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 63, N'1', N'課税区分未登録', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 63, N'2', N'税率適用期間外', N'zai01', N'2026-04-01');
 
+-- the titles offered on 09-31's 役員等 page (006 frmZaiKsYakuin.CmbCellSettei: KbnNameID 61 the officers' list, 62 the
+-- auditors', which SF5's quotation also reads to tell auditors from officers): the plainest titles of each
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 61, N'1', N'代表取締役', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 61, N'2', N'取締役', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 62, N'1', N'監査役', N'zai01', N'2026-04-01');
+
 -- the journal export items (M_ZaiShiwakeDataExportKomoku: 019 frmZaiSpShiwakeDataChushutsu lists them, SetHedder writes
 -- their names as the CSV's titles and GetMeisaiValue fills each from the journal column of the same meaning): the names
 -- of the journal import's fields (019 frmZaiSpShiwakeDataImport.3/.4.vb) and of the journal diary's CSV (038

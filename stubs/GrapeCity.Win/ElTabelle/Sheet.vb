@@ -350,8 +350,14 @@ Namespace GrapeCity.Win.ElTabelle
             If col IsNot Nothing AndAlso col.Lock AndAlso EditType = EditType.Protect Then Return False
             If c IsNot Nothing AndAlso (Not c.Enabled OrElse (c.Lock AndAlso EditType <> EditType.Normal)) Then Return False
             If c IsNot Nothing AndAlso c.Lock Then Return False
+            If TemplateLocked(row, column) Then Return False
             If TypeOf EditorAt(row, column) Is Editors.ButtonEditor Then Return False
             Return CanEnter(row, column)
+        End Function
+
+        ''' <summary>Whether a view cell's template cell is locked (a multi-row sheet's template locks every record's cell there)</summary>
+        Friend Overridable Function TemplateLocked(ByVal row As Integer, ByVal column As Integer) As Boolean
+            Return False
         End Function
 
         ''' <summary>Whether a view cell can be made the current one by a move between cells (its column shown, the cell activatable)</summary>
@@ -1841,6 +1847,11 @@ Namespace GrapeCity.Win.ElTabelle
         Friend Overrides Function CanEnter(ByVal row As Integer, ByVal column As Integer) As Boolean
             Dim t As Cell = m_Template.Cells.FindTemplateCell(row Mod RowsPerMRow, column)
             Return MyBase.CanEnter(row, column) AndAlso (t Is Nothing OrElse t.CanActivate)
+        End Function
+
+        Friend Overrides Function TemplateLocked(ByVal row As Integer, ByVal column As Integer) As Boolean
+            Dim t As Cell = m_Template.Cells.FindTemplateCell(row Mod RowsPerMRow, column)
+            Return t IsNot Nothing AndAlso t.Lock
         End Function
 
         <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>

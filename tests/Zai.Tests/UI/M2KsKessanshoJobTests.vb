@@ -97,6 +97,64 @@ Public Class M2KsKessanshoJobTests
         Assert.Matches(New Regex(" YakuinText1: 以上の通り提出します\r?\n(?:.*\r?\n)*?.* KomonsakiName: サンプル商事株式会社\r?$", RegexOptions.Multiline), text)
     End Sub
 
+    ''' <summary>
+    ''' Page 役員等 (frmZaiKsYakuin): its officer and auditor grids show the columns 役職名 and 氏名; 代表取締役 / 山田太郎 typed
+    ''' on the officers' first row and 監査役 / 佐藤花子 on the auditors', F9 (出力指示) prints both on page 4, and F12 keeps them.
+    ''' </summary>
+    <Fact>
+    Public Sub OfficersTypedOnTheirPageArePrintedAndKept()
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
+        Directory.CreateDirectory(dir)
+        Dim before As String() = Directory.GetFiles(dir, "ZaiKsKessanshoOutputEdit-*")
+        Dim headers As String = Nothing
+        Dim kept As String = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name = "frmZaiKsInputShiji" Then
+                                        DirectCast(f.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 3
+                                        DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
+                                        Return True
+                                    End If
+                                    If f.Name = "frmZaiKsOutput" Then
+                                        BMenuJob.Press(f, 9)
+                                        f.Close()
+                                        Return True
+                                    End If
+                                    Return False
+                                End Function)
+        Try
+            job.Run("mnuKsKessanshoInput", Sub(screen)
+                                               Dim tree As TreeView = DirectCast(screen.Controls.Find("treBase", True).Single(), TreeView)
+                                               tree.SelectedNode = tree.Nodes.Find("frmZaiKsYakusyoku", True).Single()
+                                               Application.DoEvents()
+                                               Dim officers = DirectCast(screen.Controls.Find("shtKessanshoYakuin", True).Single(), GrapeCity.Win.ElTabelle.GridBase)
+                                               Dim auditors = DirectCast(screen.Controls.Find("shtKessanshoKansayaku", True).Single(), GrapeCity.Win.ElTabelle.GridBase)
+                                               headers = String.Join("|", {officers, auditors}.Select(Function(g) String.Join(",", BMenuJob.GridView(g).Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText))))
+                                               PMsPage01JobTests.TypeInto(officers, 0, 0, "代表取締役")
+                                               PMsPage01JobTests.TypeInto(officers, 0, 1, "山田太郎")
+                                               PMsPage01JobTests.TypeInto(auditors, 0, 0, "監査役")
+                                               PMsPage01JobTests.TypeInto(auditors, 0, 1, "佐藤花子")
+                                               BMenuJob.Press(screen, 9)
+                                               BMenuJob.Press(screen, 12)
+                                           End Sub)
+            Dim sql As String = "SELECT YakuinName FROM M_ZaiKessanshoYakuinKansayaku WHERE JimushoID = '0001' AND NaibuID = 1 AND YakushokuKbn = @p0 AND YakushokuName = @p1"
+            kept = CStr(Db.Scalar(sql, "0", "代表取締役")) & "|" & CStr(Db.Scalar(sql, "1", "監査役"))
+        Finally
+            Using con As SqlConnection = Connection.Create("Pap05DB")
+                con.Open()
+                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiKessanshoYakuinKansayaku WHERE JimushoID = '0001' AND NaibuID = 1")
+            End Using
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.DoesNotContain(job.Messages, Function(m) m.Contains("エラー"))
+        Assert.Equal("役職名,氏名|役職名,氏名", headers)
+        Dim printed As String() = Directory.GetFiles(dir, "ZaiKsKessanshoOutputEdit-*").Except(before).ToArray()
+        Assert.True(printed.Length = 1, "F9 printed " & printed.Length & " files")
+        Dim text As String = File.ReadAllText(printed(0))
+        Assert.Matches(New Regex(" Yakushoku2: 代\s+表\s+取\s+締\s+役\r?\n.* Name: 山田太郎\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" Yakushoku2: 監\s+査\s+役\r?\n.* Name: 佐藤花子\r?$", RegexOptions.Multiline), text)
+        Assert.Equal("山田太郎|佐藤花子", kept)
+    End Sub
+
     ''' <summary>Puts the client's equity lines back as seeded (names of lines 1, 2, 15, 22, 23, no amounts).</summary>
     Friend Shared Sub ClearEquityAmounts(ByVal con As SqlConnection)
         J02GtOutputJobTests.Exec(con, "UPDATE M_ZaiKessanshoKabunushi SET Shihonkin = NULL, ShihonJunbikin = NULL, SonotaShihonjoyokin = NULL, ShihonjoyokinGokei = NULL, RiekiJunbikin = NULL, Tsumitatekin1 = NULL, Tsumitatekin2 = NULL, KurinobeRiekiJoyokin = NULL, RiekiJoyokinGokei = NULL, JikoKabusiki = NULL, KabunushiShihonGokei = NULL, SonotaYukashokenHyokasagakukin = NULL, KurinobeHedgeSonneki = NULL, HyokaKansanSagakutoGokei = NULL, ShinkabuYoyakuken = NULL, JunShisanGokei = NULL, LineItemName = CASE WHEN Renban IN (1, 2, 15, 22, 23) THEN LineItemName END WHERE JimushoID = '0001' AND NaibuID = 1")

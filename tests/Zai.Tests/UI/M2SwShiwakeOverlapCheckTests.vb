@@ -71,13 +71,16 @@ Namespace UI
 
         ''' <summary>
         ''' The job as its user runs it: the menu button opens the screen, its conditions dialog answered with January and
-        ''' OK, the screen lists the two vouchers that repeat each other as one group.
+        ''' OK, the screen lists the two vouchers that repeat each other as one group, each under the headings over the
+        ''' sections (削除 an empty tick, 借方科目 741, 金額 3,300, 摘要 overlap); a click on the second voucher ticks it, and
+        ''' F10 削除 (its question answered Yes) deletes that one alone.
         ''' </summary>
         <Fact>
-        Public Sub TheDialogsMonthListsTheRepeatingVouchers()
+        Public Sub TheDialogsMonthListsTheRepeatingVouchersAndTheTickedOneIsDeleted()
             Voucher(9813)
             Voucher(9814)
-            Dim listed As New List(Of Integer)
+            Dim shown As String = Nothing, ticked As String = Nothing
+            Dim deleted As Boolean() = Nothing
             Dim job As New BMenuJob(Function(f)
                                         If f.GetType().Name <> "frmZaiSwShiwakeOverlapCheckShiji" Then Return False
                                         DirectCast(f.Controls.Find("uclMonth", True).Single(), Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor).Value = 1
@@ -87,18 +90,24 @@ Namespace UI
             Try
                 job.Run("mnuSwShiwakeOverlapCheck", Sub(screen)
                                                         Assert.Equal("frmZaiSwShiwakeOverlapCheck", screen?.GetType().Name)
-                                                        Dim lists = DirectCast(screen.GetType().GetProperty("OverlapDataList", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(screen), IEnumerable)
-                                                        For Each list As Jalnorex.Ixvorio.Zai.Fw2.Data.CZaiShiwakeSearchKekkaInfoData In lists
-                                                            Dim serials = list.C_ZaiShiwakeSearchKekkaInfo.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("SerialNumber"))).ToList()
-                                                            If serials.Contains(9813) Then listed = serials
-                                                        Next
+                                                        Dim heading As DataGridView = BMenuJob.GridView(screen.Controls.Find("dgdHeaderArea", True).Single())
+                                                        Dim list As Control = screen.Controls.Find("dgdShiwakeErrorList", True).Single(Function(g) BMenuJob.GridView(g).Rows.Cast(Of DataGridViewRow)().Any(Function(r) r.Cells.Cast(Of DataGridViewCell)().Any(Function(c) CStr(c.FormattedValue) = "overlap")))
+                                                        Dim view As DataGridView = BMenuJob.GridView(list)
+                                                        Dim under = Function(row As Integer) String.Join(",", {"削除", "借方科目", "金額", "摘要"}.Select(Function(word) word & "=" & CStr(view(Enumerable.Range(0, heading.ColumnCount).First(Function(c) CStr(heading(c, 0).FormattedValue) = word), row).FormattedValue)))
+                                                        shown = under(0)
+                                                        BMenuJob.Click(list, 5, 2)
+                                                        ticked = under(2)
+                                                        BMenuJob.Press(screen, 10)
                                                     End Sub)
+                deleted = {IsDeleted(9813), IsDeleted(9814)}
             Finally
                 Call New ZaiShiwakeDenpyoDac().DeleteInfo("0001", 1, 9813)
                 Call New ZaiShiwakeDenpyoDac().DeleteInfo("0001", 1, 9814)
             End Try
             Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
-            Assert.Contains(9814, listed)
+            Assert.Equal("削除=□,借方科目=741,金額=3,300,摘要=overlap", shown)
+            Assert.Equal("削除=■,借方科目=741,金額=3,300,摘要=overlap", ticked)
+            Assert.Equal({False, True}, deleted)
         End Sub
 
     End Class

@@ -373,7 +373,7 @@ Public Class PMsPage01JobTests
         Assert.Equal("A", stored)
     End Sub
 
-    ''' <summary>01-51: the reservations are listed by report with the months as headers; typed copies are stored on 確認.</summary>
+    ''' <summary>01-51: the reservations are listed by report with the months as headers; typed copies are stored on 確認, an x typed in a copy cell (a number cell) is not.</summary>
     <Fact>
     Public Sub ReservedCopiesAreSaved()
         Dim listed As String = Nothing
@@ -384,16 +384,17 @@ Public Class PMsPage01JobTests
                                                  Dim sheet = DirectCast(screen.Controls.Find("shtPrintYoyakuInput", True).Single(), Sheet)
                                                  listed = sheet.Columns(1).Caption & ":" & String.Join(",", Enumerable.Range(0, sheet.MaxRows).Select(Function(i) sheet(0, i).Text))
                                                  TypeInto(sheet, 0, 1, "2")
+                                                 TypeInto(sheet, 0, 2, "x")
                                                  DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
                                                  Application.DoEvents()
                                              End Sub)
-            stored = Scalar("SELECT NumberOfCopy1 FROM M_ZaiPrintYoyaku WHERE JimushoID = '0001' AND NaibuID = 1 AND YoyakuGroupCode = 'DummyShisanhyo'")
+            stored = Scalar("SELECT NumberOfCopy1 + ',' + NumberOfCopy2 FROM M_ZaiPrintYoyaku WHERE JimushoID = '0001' AND NaibuID = 1 AND YoyakuGroupCode = 'DummyShisanhyo'")
         Finally
-            Exec("UPDATE M_ZaiPrintYoyaku SET NumberOfCopy1 = '0' WHERE JimushoID = '0001' AND NaibuID = 1")
+            Exec("UPDATE M_ZaiPrintYoyaku SET NumberOfCopy1 = '0', NumberOfCopy2 = '0' WHERE JimushoID = '0001' AND NaibuID = 1")
         End Try
         Assert.Empty(job.Errors)
         Assert.Equal("4月:試算表,連月貸借対照表,連月損益計算書,予算管理表,二期比較貸借対照表,二期比較損益計算書", listed)
-        Assert.Equal("2", CStr(stored))
+        Assert.Equal("2,0", CStr(stored))
     End Sub
 
     ''' <summary>
