@@ -84,13 +84,15 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                 If m_ErrorTip Is Nothing Then m_ErrorTip = New ToolTip()
                 m_ErrorTip.ToolTipTitle = ErrorCaption
                 m_ErrorTip.SetToolTip(Me, ErrorText)
+                ' 誤りの文言は欄の下にすぐ出します(マウスを載せたときだけの表示では、利用者は色が変わった理由を知りません)
+                If Me.IsHandleCreated AndAlso Me.Visible Then m_ErrorTip.Show(ErrorText, Me, 0, Me.Height)
             End If
         End Sub
 
         Public Sub ClearError() Implements IJalnorexErrorControl.ClearError
             If m_IsError AndAlso Not m_NormalBackColor.IsEmpty Then Me.BackColor = m_NormalBackColor
             m_IsError = False
-            If m_ErrorTip IsNot Nothing Then m_ErrorTip.SetToolTip(Me, "")
+            If m_ErrorTip IsNot Nothing Then m_ErrorTip.SetToolTip(Me, "") : m_ErrorTip.Hide(Me)
         End Sub
 
     End Class

@@ -583,7 +583,11 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             If key = Keys.Enter Then
                 ' True: Enter moves the focus on to the next cell (past the last cell on to the next control);
                 ' False: the sheet does not move on Enter (the screen's own KeyDown moves the cell)
-                If Not controller.IsFocusMoveOnEnter Then Return True
+                If Not controller.IsFocusMoveOnEnter Then
+                    ' the active cell's edit still ends (a button cell's too: its LeaveEdit)
+                    TryCast(grid, MultiRowSheet)?.KeyAction(MKeyAction.EndEdit)
+                    Return True
+                End If
             ElseIf key = Keys.Tab Then
                 toControl = controller.IsMoveOnTab OrElse Not controller.IsCellMoveOnTab
             Else

@@ -43,6 +43,17 @@ Namespace GrapeCity.Win.ElTabelle
         Private Class GridView
             Inherits DataGridView
             Friend Rebinding As Boolean
+            ''' <summary>
+            ''' Mono's view ends the preview of a key its cell's editing box takes (every key but the arrows) here; a
+            ''' function key goes on to the form's preview (KeyPreview) as it does outside an edit
+            ''' </summary>
+            Protected Overrides Function ProcessKeyPreview(ByRef m As Message) As Boolean
+                If MyBase.ProcessKeyPreview(m) Then Return True
+                Dim key As Keys = CType(m.WParam.ToInt32(), Keys) Or Control.ModifierKeys
+                Dim editing As IDataGridViewEditingControl = TryCast(EditingControl, IDataGridViewEditingControl)
+                If m.Msg <> &H100 OrElse Not IsCurrentCellInEditMode OrElse editing Is Nothing OrElse (key And Keys.KeyCode) < Keys.F1 OrElse (key And Keys.KeyCode) > Keys.F12 OrElse Not editing.EditingControlWantsInputKey(key, False) Then Return False
+                Return DirectCast(Parent, GridBase).PreviewKey(m)
+            End Function
             Protected Overrides Sub OnHandleCreated(e As EventArgs)
                 Rebinding = True
                 Try
@@ -60,6 +71,11 @@ Namespace GrapeCity.Win.ElTabelle
                 End Try
             End Sub
         End Class
+
+        ''' <summary>Passes a key of the view to the form's preview</summary>
+        Friend Function PreviewKey(ByRef m As Message) As Boolean
+            Return MyBase.ProcessKeyPreview(m)
+        End Function
 
         ''' <summary>Number of rows of the view</summary>
         Protected MustOverride Function GridRowCount() As Integer
@@ -99,6 +115,8 @@ Namespace GrapeCity.Win.ElTabelle
         Public Property ScrollBarStyle As ScrollBarStyle
         Public Property MouseWheelAction As MouseWheelAction
         Public Property ExitOnArrows As Boolean
+        ''' <summary>Whether locked cells (and columns) are protected from editing</summary>
+        Public Property Protect As Boolean
         Public Property KeepHighlighted As Boolean
         Public Property HighlightEditText As Boolean
         Public Property HighlightColor As Color = Color.Empty
@@ -347,7 +365,7 @@ Namespace GrapeCity.Win.ElTabelle
             If EditType = EditType.NonEditable OrElse EditType = EditType.ReadOnly Then Return False
             Dim c As Cell = FindCell(row, column)
             Dim col As Column = Columns.Find(column)
-            If col IsNot Nothing AndAlso col.Lock AndAlso EditType = EditType.Protect Then Return False
+            If col IsNot Nothing AndAlso col.Lock AndAlso (EditType = EditType.Protect OrElse Protect) Then Return False
             If c IsNot Nothing AndAlso (Not c.Enabled OrElse (c.Lock AndAlso EditType <> EditType.Normal)) Then Return False
             If c IsNot Nothing AndAlso c.Lock Then Return False
             If TypeOf EditorAt(row, column) Is Editors.ButtonEditor Then Return False
@@ -1000,9 +1018,6 @@ Namespace GrapeCity.Win.ElTabelle
             e.Graphics.ResetClip()
             e.Handled = True
         End Sub
-
-        ''' <summary>Whether locked cells are protected from editing</summary>
-        Public Property Protect As Boolean
 
         Private m_Ime As ImeHandler
 
@@ -1757,9 +1772,6 @@ Namespace GrapeCity.Win.ElTabelle
             End Get
         End Property
 
-        ''' <summary>Whether locked cells are protected from editing</summary>
-        Public Property Protect As Boolean
-
         ''' <summary>Copies the values of a block of records' cells to the block starting at the destination</summary>
         Public Sub Copy(ByVal source As MRange, ByVal destination As MPosition)
             Dim values As New List(Of Tuple(Of Integer, Integer, Integer, Object))()
@@ -2063,6 +2075,10 @@ Namespace GrapeCity.Win.ElTabelle
         End Sub
 
         Public Sub KeyAction(ByVal action As MKeyAction)
+            ' a button cell takes the keys while it is the active cell (no text edit opens on it): a key that ends the
+            ' edit or moves on leaves its edit (LeaveEdit), as 060's 設定 opens its dialog from LeaveEdit after its Enter
+            Dim moves As MKeyAction() = {MKeyAction.EndEdit, MKeyAction.Up, MKeyAction.Down, MKeyAction.RightCell, MKeyAction.NextCell, MKeyAction.MTabNext, MKeyAction.Tab, MKeyAction.PreviousCell, MKeyAction.MTabPrevious}
+            If moves.Contains(action) AndAlso CurrentRow >= 0 AndAlso CurrentColumn >= 0 AndAlso Not View.IsCurrentCellInEditMode AndAlso TypeOf EditorAt(CurrentRow, CurrentColumn) Is Editors.ButtonEditor Then OnEditEnded(CurrentRow, CurrentColumn)
             Select Case action
                 Case MKeyAction.Up : MoveBy(-1, 0, False)
                 Case MKeyAction.Down : MoveBy(1, 0, False)

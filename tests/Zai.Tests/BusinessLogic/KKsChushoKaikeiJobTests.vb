@@ -26,6 +26,26 @@ Namespace BusinessLogic
             Assert.Contains("テスト会計事務所", text)
         End Sub
 
+        ''' <summary>印刷 (F9) with the submission date left as the screen opens (its era only): the date box marks its year and says, under it, what is wrong.</summary>
+        <Fact>
+        Public Sub PrintWithNoDateSaysWhatTheDateBoxWants()
+            Dim said As String = Nothing, marked As String = Nothing
+            Dim job As New BMenuJob(Function(f) False)
+            job.Run("mnuKsChushoKaikeiOutput", Sub(screen)
+                                                   Dim d As JalnorexDateTimeEditor2 = DirectCast(screen.Controls.Find("txtTeishutsuDate", True).Single(), JalnorexDateTimeEditor2)
+                                                   BMenuJob.Press(screen, 9)
+                                                   Dim part As JalnorexDatePartEditor = {d.cmbEra, d.cmbYear, d.cmbMonth, d.cmbDay}.First(Function(p) p.IsError)
+                                                   marked = part.Name
+                                                   ' the words the box shows: its error tip's window, on the screen
+                                                   Dim tip = DirectCast(GetType(JalnorexDatePartEditor).GetField("m_ErrorTip", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(part), ToolTip)
+                                                   Dim window = DirectCast(GetType(ToolTip).GetField("tooltip_window", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(tip), Control)
+                                                   If window.Visible Then said = window.Text
+                                               End Sub)
+            Assert.Empty(job.Errors)
+            Assert.Equal("cmbYear", marked)
+            Assert.Equal("日付を正しく入力してください。", said)
+        End Sub
+
         ''' <summary>The date box's era and day show in full: the part of each box before its ▼ button holds its text, clear of the box's own drop-down arrow.</summary>
         <Fact>
         Public Sub DateBoxShowsTheTypedEraAndDay()

@@ -94,6 +94,58 @@ Public Class BBmZandakaInputJobTests
     End Sub
 
     ''' <summary>
+    ''' The month 4 (April, the journal's start month: its figures come from vouchers, the screen locks its column): the
+    ''' balance 5000 typed on 511's locked cell is not taken, the cell shows what it showed, and 確認 stores nothing.
+    ''' </summary>
+    <Fact>
+    Public Sub TheLockedMonthTakesNoTyping()
+        Dim listed As String = Nothing, before As String = Nothing, shown As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Dim departments As Object()() = New Object()() {New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}}
+        Dim bumonKanri As Object() = ClientSettings.Switch(departments)
+        Dim stored As Object
+        Try
+            Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, @p0, 'B49', N'B49部門', '', '0', '0', '0', '0', 1)", BumonNaibuID)
+            job.Run("mnuBmZandakaInput", Sub(screen)
+                                             screen.Controls.Find("uclBumonCode", True).Single().Controls.Find("txtBumonCode", True).Single().Focus()
+                                             ' the code, Enter (to 月別入力), Tab (入力年月), Tab (経過月), the month 4, Tab
+                                             For Each key As Object In New Object() {"B49", Keys.Enter, Keys.Tab, Keys.Tab, "4", Keys.Tab}
+                                                 Dim target As Control = Focused(screen)
+                                                 If TypeOf key Is String Then
+                                                     BMenuJob.Type(target, CStr(key))
+                                                 ElseIf Not target.PreProcessMessage(Message.Create(target.Handle, &H100, New IntPtr(CInt(key)), IntPtr.Zero)) Then
+                                                     Throw New InvalidOperationException(key.ToString() & " not taken by " & target.Name)
+                                                 End If
+                                                 Application.DoEvents()
+                                             Next
+                                             Dim sheet = DirectCast(screen.Controls.Find("shtBumonKamokuZandakaTsuki", True).Single(), JalnorexSheetEx)
+                                             ' a click on 511's balance (the column the screen lets the cursor into and locks)
+                                             Dim row As Integer = Enumerable.Range(0, sheet.MaxRows).First(Function(r) sheet(0, r).Text = "511")
+                                             BMenuJob.Click(sheet, 4, row)
+                                             Dim at = sheet.ActivePosition
+                                             listed = sheet(0, at.Row).Text & " column " & at.Column
+                                             before = sheet(at.Column, at.Row).Text
+                                             sheet.Focus()
+                                             Application.DoEvents()
+                                             J02SwJobTests.Keyboard(DirectCast(screen, Form), "5000~")
+                                             shown = sheet(at.Column, at.Row).Text
+                                             DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                             Application.DoEvents()
+                                         End Sub)
+            stored = Db.Scalar("SELECT COUNT(*) FROM M_ZaiBumonKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID)
+        Finally
+            Db.Exec("DELETE FROM M_ZaiBumonKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID)
+            Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID)
+            ClientSettings.Restore(departments, bumonKanri)
+        End Try
+        ' (job.Errors is not asserted here: the month 4 disables the unit choice the focus passes, and Mono's focus message
+        ' on its panel logs "Cannot activate invisible or disabled control", issue 47's 08-42 item, mended apart)
+        Assert.Equal("511 column 4", listed)
+        Assert.Equal(before, shown)
+        Assert.Equal(0, CInt(stored))
+    End Sub
+
+    ''' <summary>
     ''' A department code no department has, typed and left, is refused (its message) and holds the screen; emptied and
     ''' left again, 終了 (F12) closes the screen (the refused code's mark went with the entry that passed).
     ''' </summary>

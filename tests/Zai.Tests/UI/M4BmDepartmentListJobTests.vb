@@ -173,6 +173,34 @@ Public Class M4BmDepartmentListJobTests
     ''' (555) is refused with its message alone (before: "Index was outside the bounds of the array." first), and the
     ''' child's code typed next into the same cell is saved by 確認 as the summary department's child.
     ''' </summary>
+    ''' <summary>05-32: Enter on a common-cost department's 設定 cell opens its allocation dialog, as a click on it does.</summary>
+    <Fact>
+    Public Sub EnterOnTheSettingCellOpensTheDialog()
+        Dim opened As Boolean
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Controls.Find("dgdBumonHaifuShukei", True).Any() Then opened = True
+                                    Return False
+                                End Function)
+        Dim departments As Object()() = New Object()() {New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}}
+        Dim bumonKanri As Object() = ClientSettings.Switch(departments)
+        Try
+            Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 99481, 'M48', N'M4共通', '', '1', '0', '0', '0', 1)")
+            job.Run("mnuBmHaifusakiInput", Sub(screen)
+                                               Dim sheet = DirectCast(screen.Controls.Find("dgdBumonInfo", True).Single(), JalnorexMultiRowSheetEx)
+                                               sheet.ActivePosition = New GrapeCity.Win.ElTabelle.MPosition(0, 3, 0)
+                                               sheet.Focus()
+                                               Application.DoEvents()
+                                               J02SwJobTests.Keyboard(DirectCast(screen, Form), "~")
+                                           End Sub)
+        Finally
+            Db.Exec("DELETE FROM M_ZaiBumonHaifuShukei WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = 99481")
+            Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = 99481")
+            ClientSettings.Restore(departments, bumonKanri)
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(vbLf, job.Errors))
+        Assert.True(opened, "Enter on 設定 opened no dialog")
+    End Sub
+
     <Fact>
     Public Sub ARefusedChildCodeLetsTheNextCodeBeSaved()
         Dim typed As Boolean = False

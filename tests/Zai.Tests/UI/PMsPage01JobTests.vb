@@ -222,6 +222,36 @@ Public Class PMsPage01JobTests
     End Sub
 
     ''' <summary>
+    ''' 01-34: 終了 (F12) pressed while a summary is being typed into the list (its cell's edit open) closes the screen, as
+    ''' it does with the focus anywhere else.
+    ''' </summary>
+    <Fact>
+    Public Sub EndKeyWhileTypingASummaryClosesTheScreen()
+        Dim editing As Boolean, closed As Boolean
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            job.Run("mnuMsTekiyoInput", Sub(screen)
+                                            BMenuJob.Type(screen.Controls.Find("txtKamokuCode", True).First(), "511")
+                                            ' Enter to the cursor-move option, Enter into the list, the summary typed
+                                            J02SwJobTests.Keyboard(DirectCast(screen, Form), "~~4321")
+                                            editing = DirectCast(screen.Controls.Find("dgdRensoTekiyo", True).Single(), MultiRowSheet).EditState
+                                            Dim focused As Control = FtScreen.All(screen).Last(Function(c) c.Focused)
+                                            Dim down As Message = Message.Create(focused.Handle, &H100, New IntPtr(Keys.F12), IntPtr.Zero)
+                                            If focused.PreProcessControlMessage(down) <> PreProcessControlState.MessageProcessed Then
+                                                GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(focused, New Object() {down})
+                                            End If
+                                            Application.DoEvents()
+                                            closed = screen.IsDisposed OrElse Not screen.Visible
+                                        End Sub)
+        Finally
+            Exec("DELETE FROM M_ZaiTekiyoRenso WHERE JimushoID = '0001' AND NaibuID = 1 AND Tekiyo = '4321'")
+        End Try
+        Assert.Empty(job.Errors)
+        Assert.True(editing, "the summary's cell was not being edited")
+        Assert.True(closed, "F12 did not close the screen")
+    End Sub
+
+    ''' <summary>
     ''' 01-34 by the keys: the account code typed and Enter stops at the cursor-move option (the screen's own next stop),
     ''' which shows that it has the focus; Enter takes the focus into the list, where the summary is typed (Enter); 次へ
     ''' stores it.
