@@ -172,6 +172,21 @@ Namespace GrapeCity.Win.ElTabelle
             Return View.Focus()
         End Function
 
+        ''' <summary>
+        ''' Moved to by a key (Tab, Enter ...): the grid goes on into its view only when its form gave it the focus, as on
+        ''' Windows. Mono's ContainerControl.Select goes on when the box being left refused the move in its Validating: the
+        ''' box's checks ran (and its message showed) a second time, and the grid kept the refusing box as its ActiveControl,
+        ''' outside it, so the grid's next focus message threw "Cannot activate invisible or disabled control."
+        ''' </summary>
+        Protected Overrides Sub [Select](directed As Boolean, forward As Boolean)
+            Dim container As IContainerControl = If(Parent Is Nothing, Nothing, Parent.GetContainerControl())
+            If container IsNot Nothing Then
+                container.ActiveControl = Me
+                If container.ActiveControl IsNot Me Then Return
+            End If
+            If directed Then SelectNextControl(Nothing, forward, True, True, False)
+        End Sub
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
             m_Initializing = True
         End Sub

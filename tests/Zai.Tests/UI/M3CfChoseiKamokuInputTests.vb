@@ -57,8 +57,9 @@ Public Class M3CfChoseiKamokuInputTests
 
     ''' <summary>
     ''' 08-42 from its menu button: a category no one has (99) typed into 調整入力区分 with Enter is refused with its
-    ''' message and loads no list of its own; 終了 then closes without a change and saves no row (the refused category's
-    ''' default row, kind 99 with 備考 財務より, was saved before).
+    ''' message, once, and loads no list of its own; 01 typed with Enter is taken; 終了 then closes without a change and
+    ''' saves no row (the refused category's default row, kind 99 with 備考 財務より, was saved before), and the program
+    ''' stays (the grid kept the refused box as its own: its next focus ended the program).
     ''' </summary>
     <Fact>
     Public Sub ARefusedCategoryLeavesNoRowOnClosing()
@@ -66,7 +67,7 @@ Public Class M3CfChoseiKamokuInputTests
         Try
             CCfCashFlowOn.Run("1", Sub() job.Run("mnuCfChoseiKamokuInput", Sub(screen)
                                                                                 Dim box As Control = screen.Controls.Find("uclChoseiInputKbn", True).Single().Controls.Find("txtChoseiKbn", True).Single()
-                                                                                For Each typed As String In {"99"}
+                                                                                For Each typed As String In {"99", "01"}
                                                                                     DirectCast(box, TextBoxBase).SelectAll()
                                                                                     BMenuJob.Type(box, typed)
                                                                                     box.PreProcessMessage(Message.Create(box.Handle, &H100, New IntPtr(CInt(Keys.Enter)), IntPtr.Zero))
@@ -74,7 +75,7 @@ Public Class M3CfChoseiKamokuInputTests
                                                                                 Next
                                                                                 BMenuJob.Press(screen, 12)
                                                                             End Sub))
-            Assert.Contains(job.Messages, Function(m) m.Contains("調整入力区分が正しくありません"))
+            Assert.Equal(1, job.Messages.Where(Function(m) m.Contains("調整入力区分が正しくありません")).Count())
             Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM M_ZaiCFChoseiKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChoseiInputKbn <> '01'")))
             Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM M_ZaiCFChoseiKamoku WHERE JimushoID = '0001' AND NaibuID = 1")))
             Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
