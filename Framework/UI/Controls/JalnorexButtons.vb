@@ -113,6 +113,30 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Return MyBase.ProcessDialogKey(keyData)
         End Function
 
+        ''' <summary>
+        ''' A button with a DialogResult on a modal form: as on Windows, the form holds the button's result while the Click
+        ''' handlers run and closes after them, unless a handler set its DialogResult back to None (a refused entry). Mono's
+        ''' Form.DialogResult closes a modal form the moment it is set (its closing events run then), so the button's result
+        ''' is put in the form's field and handed to the form after the handlers.
+        ''' </summary>
+        Protected Overrides Sub OnClick(e As EventArgs)
+            Dim form As Form = Me.FindForm()
+            Dim held As Reflection.FieldInfo = GetType(Form).GetField("dialog_result", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Dim result As DialogResult = Me.DialogResult
+            If result = DialogResult.None OrElse form Is Nothing OrElse Not form.Modal OrElse held Is Nothing Then
+                MyBase.OnClick(e)
+                Return
+            End If
+            held.SetValue(form, result)
+            Me.DialogResult = DialogResult.None
+            Try
+                MyBase.OnClick(e)
+            Finally
+                Me.DialogResult = result
+            End Try
+            If Not form.IsDisposed AndAlso form.Visible AndAlso form.DialogResult = result Then form.DialogResult = result
+        End Sub
+
     End Class
 
     ''' <summary>

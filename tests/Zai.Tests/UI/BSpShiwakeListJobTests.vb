@@ -50,6 +50,30 @@ Public Class BSpShiwakeListJobTests
         Assert.Equal("4|20|111|現金|4,321", first)
     End Sub
 
+    ''' <summary>
+    ''' 13-33's month dialog answered with 6月 to 4月 and its OK: the range is refused with its message, once, and the
+    ''' dialog stays for the months to be typed again (the screen sets its DialogResult back to None; the OK button's
+    ''' result had closed it already, before its Click handler ran).
+    ''' </summary>
+    <Fact>
+    Public Sub AReversedMonthRangeKeepsTheMonthDialogOpen()
+        Dim afterRefusal As String = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiSpTsukiShitei" Then Return BMenuJob.Yes(f)
+                                    DirectCast(f.Controls.Find("uclFromDenpyoMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 6
+                                    DirectCast(f.Controls.Find("uclToDenpyoMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                    Dim closed As Boolean = False
+                                    AddHandler f.FormClosed, Sub() closed = True
+                                    DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
+                                    afterRefusal = If(closed, "closed", "open")
+                                    Return False
+                                End Function)
+        job.Run("mnuSpShiwakeList", Sub(screen)
+                                    End Sub)
+        Assert.Equal("open", afterRefusal)
+        Assert.Single(job.Messages)
+    End Sub
+
     Private Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)
         Using cmd As New SqlCommand(sql, con)
             For i As Integer = 0 To values.Length - 1
