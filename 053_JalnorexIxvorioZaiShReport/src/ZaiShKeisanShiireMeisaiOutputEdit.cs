@@ -277,7 +277,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.ReportFooter.Controls.AddRange(new GrapeCity.ActiveReports.SectionReportModel.ARControl[] { this.lblGokei, this.ZeinukiTorihikiKazeiGokei, this.ShohizeiKazeiGokei, this.ZeikomiTorihikiKazeiGokei, this.ZeinukiTorihikiHiKaazeiGokei, this.ShohizeiHiKazeiGokei, this.ZeikomiTorihikiHiKazeiGokei, this.ZeinukiTorihikiKazeiHiKaazeiGokei, this.ShohizeiKazeiHiKazeiGokei, this.ZeikomiTorihikiKazeiHiKazeiGokei, this.KojoShohizeigakuGokei, this.lblKojo, this.SubZeiritsu });
             this.ReportFooter.Height = 0.8F;
             this.ReportFooter.Name = "ReportFooter";
-            this.ReportFooter.CanGrow = false;
+            this.ReportFooter.CanGrow = true;
             // 
             // lblTitle
             // 

@@ -84,7 +84,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.Detail.Controls.AddRange(new GrapeCity.ActiveReports.SectionReportModel.ARControl[] { this.SubZeiritsuKbn });
             this.Detail.Height = 0.2F;
             this.Detail.Name = "Detail";
-            this.Detail.CanGrow = false;
+            this.Detail.CanGrow = true;
             // 
             // SubZeiritsuKbn
             // 

@@ -2478,7 +2478,70 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.Sections.Add(this.GroupFooter2_1);
             this.Sections.Add(this.GroupFooter2);
             this.Sections.Add(this.GroupFooter1);
+            this.LayOutRows();
         }
         #endregion
+
+        /// <summary>
+        /// Places each section's rate summary in rows and columns, read off the names the Format handlers fill: a row for
+        /// the taxable (Kazei), the non-taxable (Hikazei) and the combined figures, each rate (Zeiritsu1, 2, ...) at the
+        /// left of its row with the row's label beside it, and a column each for the tax-excluded (Zeinuki), tax-included
+        /// (Zeikomi) and tax (Shohizei) amounts, the totals (...Gokei), the tax totals (...ShohizeiGokei) and the
+        /// imported goods' national tax (Kokuzei). The section is as high as its rows. The headings (lbl...Zeikomi1 and the
+        /// like), whose texts no piece holds, stay where they are.
+        /// </summary>
+        private void LayOutRows()
+        {
+            const float rowHeight = 0.2F;
+            foreach (GrapeCity.ActiveReports.SectionReportModel.Section section in this.Sections)
+            {
+                int rows = 0;
+                bool split = false;
+                foreach (GrapeCity.ActiveReports.SectionReportModel.ARControl control in section.Controls)
+                {
+                    split = split || control.Name.Contains("Kazei");
+                }
+                foreach (GrapeCity.ActiveReports.SectionReportModel.ARControl control in section.Controls)
+                {
+                    if (control is GrapeCity.ActiveReports.SectionReportModel.Line) continue;
+                    string name = control.Name;
+                    System.Text.RegularExpressions.Match rate = System.Text.RegularExpressions.Regex.Match(name, @"Zeiritsu(\d)$");
+                    System.Text.RegularExpressions.Match label = System.Text.RegularExpressions.Regex.Match(name, @"^lbl[A-Za-z]+\d*?(\d)$");
+                    int row, column;
+                    if (rate.Success || name == "Zeiritsu")
+                    {
+                        row = rate.Success ? int.Parse(rate.Groups[1].Value) - 1 : 0;
+                        column = -2;
+                    }
+                    else if (control is GrapeCity.ActiveReports.SectionReportModel.Label)
+                    {
+                        // The row labels (lblShiire1..3); the headings stay where they are.
+                        if (!label.Success || System.Text.RegularExpressions.Regex.IsMatch(name, "(Zeikomi|Zeinuki|Shohizei|Shohizeigaku|Gokei|Kokuzei|Shiharaitaika)1$")) continue;
+                        row = int.Parse(label.Groups[1].Value) - 1;
+                        column = -1;
+                    }
+                    else
+                    {
+                        // A section of one line of figures (the detail's deductible tax) keeps it in its first row.
+                        if (name.Contains("KazeiHiKazei")) row = 2;
+                        else if (name.Contains("Hikazei") || name.Contains("HiKazei")) row = 1;
+                        else if (name.Contains("Kazei")) row = 0;
+                        else row = split ? 2 : 0;
+                        if (name.Contains("Kokuzei")) column = 5;
+                        else if (name.EndsWith("ShohizeiGokei") || name.EndsWith("ShohizeiGaku")) column = 4;
+                        else if (name.EndsWith("Gokei")) column = 3;
+                        else if (name.EndsWith("Shohizei")) column = 2;
+                        else if (name.EndsWith("Zeikomi")) column = 1;
+                        else if (name.EndsWith("Zeinuki")) column = 0;
+                        else continue;
+                    }
+                    control.Top = row * rowHeight;
+                    control.Left = column == -2 ? 0F : column == -1 ? 0.65F : 1.3F + column * 1.0F;
+                    control.Width = column < 0 ? 0.65F : 1.0F;
+                    rows = System.Math.Max(rows, row + 1);
+                }
+                if (rows > 0) section.Height = rows * rowHeight;
+            }
+        }
     }
 }

@@ -15,14 +15,14 @@ Public Class ZaiGtNikiHikakuSonnekiOutputEdit
         MyBase.New()
         Category = ZaiFwConst.Category.Gt
         SetTitle("二期比較損益計算書")
-        AddColumn("KamokuName", "科目", "KamokuName", 1.9!, "")
+        AddColumn("KamokuName", "科目", "KamokuName", 1.5!, "")
         AddColumn("TogetsuZenKingaku", "当月前期", "TogetsuZenKingaku", 0.85!, "#,##0")
         AddColumn("TogetsuTokiKingaku", "当月当期", "TogetsuTokiKingaku", 0.85!, "#,##0")
-        AddColumn("TogetsuZogen", "当月増減", "TogetsuZogen", 0.8!, "#,##0")
+        AddColumn("TogetsuZogen", "当月増減", "TogetsuZogen", 0.75!, "#,##0")
         AddColumn("TogetsuHiritsu", "前期比(%)", "TogetsuHiritsu", 0.55!, "#,##0.0")
         AddColumn("RuikeiZenKingaku", "累計前期", "RuikeiZenKingaku", 0.85!, "#,##0")
         AddColumn("RuikeiTokiKingaku", "累計当期", "RuikeiTokiKingaku", 0.85!, "#,##0")
-        AddColumn("RuikeiZogen", "累計増減", "RuikeiZogen", 0.8!, "#,##0")
+        AddColumn("RuikeiZogen", "累計増減", "RuikeiZogen", 0.75!, "#,##0")
         AddColumn("RuikeiHiritsu", "前期比(%)", "RuikeiHiritsu", 0.55!, "#,##0.0")
     End Sub
 

@@ -2,6 +2,9 @@
 ' ReportStart, DataInitialize, then for each record FetchData (EOF ends the data), group breaks by
 ' each GroupHeader's DataField, and each section's Format / BeforePrint / AfterPrint; page
 ' headers and footers on every page, PageStart / PageEnd, sub-reports run in place, ReportEnd.
+' A sub-report in a detail of ColumnCount columns lays its sections down the first column, then on
+' down the next (DownAcross), and below the last column a new row of columns on the next page; a group
+' kept together (GroupKeepTogether) that reaches a column's foot goes on whole at the next column's top.
 ' Text boxes bound by DataField take the current record's field. The pages it builds are lists of
 ' the controls' final texts and positions (inches).
 Imports System.Data
@@ -33,6 +36,24 @@ Namespace GrapeCity.ActiveReports
         Private m_BodyBottom As Single
         Private m_PageHasBody As Boolean
         Private m_PendingNewPage As Boolean
+        ''' <summary>Where the body of the current page starts (below its page header and repeated group headers).</summary>
+        Private m_BodyTop As Single
+
+        ' A band laid in the columns of its parent's detail: the column it is in, the top of the current row of
+        ' columns, each column's width with its spacing, and the height of a column on the parent's later pages.
+        Private m_ColumnCount As Integer = 1
+        Private m_Column As Integer
+        Private m_ColumnTop As Single
+        Private m_ColumnPitch As Single
+        Private m_NextColumnHeight As Single
+        Private m_ColumnsBottom As Single
+        ' A group kept together (GroupKeepTogether) in columns: its first item on the band and where it began.
+        Private m_KeepFrom As Integer = -1
+        Private m_KeepTop As Single
+        Private m_KeepStyle As GroupKeepTogether
+        ''' <summary>For a band: the room below its top on the parent's page, and on the parent's later pages.</summary>
+        Private m_RoomFirst As Single = Single.MaxValue
+        Private m_RoomNext As Single = Single.MaxValue
 
         Private m_GroupStartPage As Integer()
         Private m_OpenHeaderItems As List(Of PageItem)()
@@ -93,8 +114,12 @@ Namespace GrapeCity.ActiveReports
             RunCore()
         End Sub
 
-        ''' <summary>Runs a report inside a SubReport control of another report; returns its items (relative) and height.</summary>
-        Friend Shared Function RunBand(ByVal subReport As SectionReport, ByVal parent As SectionReport, ByRef height As Single) As List(Of PageItem)
+        ''' <summary>
+        ''' Runs a report inside a SubReport control of another report; returns its items (relative) and height.
+        ''' roomFirst / roomNext: the room below the band's top on the parent's page and on its later pages; columns: the
+        ''' parent's detail when the control stands in it (its ColumnCount columns of the parent's print width).
+        ''' </summary>
+        Friend Shared Function RunBand(ByVal subReport As SectionReport, ByVal parent As SectionReport, ByRef height As Single, ByVal roomFirst As Single, ByVal roomNext As Single, ByVal columns As Detail) As List(Of PageItem)
             subReport.ParentReport = parent
             subReport.PageNumber = parent.PageNumber
             subReport.Document.Pages.Clear()
@@ -102,8 +127,15 @@ Namespace GrapeCity.ActiveReports
             r.m_Margins = New Margins(0, 0, 0, 0)
             r.m_PageWidth = subReport.PrintWidth
             r.m_PageHeight = Single.MaxValue
+            r.m_RoomFirst = roomFirst
+            r.m_RoomNext = roomNext
+            If columns IsNot Nothing AndAlso columns.ColumnCount > 1 Then
+                r.m_ColumnCount = columns.ColumnCount
+                r.m_ColumnPitch = (parent.PrintWidth + columns.ColumnSpacing) / columns.ColumnCount
+                r.m_NextColumnHeight = roomNext
+            End If
             r.RunCore()
-            height = r.m_Y
+            height = If(r.m_ColumnCount > 1, Math.Max(r.m_ColumnsBottom, r.m_Y), r.m_Y)
             Return r.m_Page.Items
         End Function
 
@@ -152,6 +184,7 @@ Namespace GrapeCity.ActiveReports
                 End If
                 If firstChanged >= 0 Then OpenGroups(firstChanged)
                 If m_Detail IsNot Nothing Then PrintSection(m_Detail)
+                If m_KeepStyle = GroupKeepTogether.FirstDetail Then m_KeepFrom = -1
                 prevKeys = keys
                 prevValues = values
                 eof = Fetch(rows, recordIndex)
@@ -202,6 +235,11 @@ Namespace GrapeCity.ActiveReports
                 Dim gh As GroupHeader = m_GroupHeaders(k)
                 m_GroupStartPage(k) = m_Report.PageNumber
                 m_OpeningGroup = k
+                If m_ColumnCount > 1 AndAlso gh.GroupKeepTogether <> GroupKeepTogether.None AndAlso m_KeepFrom < 0 Then
+                    m_KeepFrom = m_Page.Items.Count
+                    m_KeepTop = m_Y
+                    m_KeepStyle = gh.GroupKeepTogether
+                End If
                 Dim placed As List(Of PageItem) = Nothing
                 Dim h As Single
                 PrintSection(gh, placed, h)
@@ -217,6 +255,7 @@ Namespace GrapeCity.ActiveReports
                 m_OpenHeaderItems(k) = Nothing
                 If m_GroupFooters(k) IsNot Nothing Then PrintSection(m_GroupFooters(k))
             Next
+            m_KeepFrom = -1
         End Sub
 
         Private Function GroupKeys() As Object()
@@ -309,7 +348,7 @@ Namespace GrapeCity.ActiveReports
             m_PageHasBody = False
             m_PendingNewPage = False
             If m_Band Then
-                m_BodyBottom = Single.MaxValue
+                m_BodyBottom = If(m_ColumnCount > 1, m_RoomFirst, Single.MaxValue)
                 Return
             End If
             m_Report.PageNumber += 1
@@ -346,6 +385,7 @@ Namespace GrapeCity.ActiveReports
                     gh.IsRepeating = False
                 End If
             Next
+            m_BodyTop = m_Y
         End Sub
 
         Private Sub EndPage()
@@ -362,15 +402,54 @@ Namespace GrapeCity.ActiveReports
         End Sub
 
         Private Sub NewPage()
+            If m_Band Then
+                NextColumn()
+                Return
+            End If
             EndPage()
             StartPage()
         End Sub
 
+        ''' <summary>A band laid in columns goes on at the top of its next column; after the last, a new row of columns below.</summary>
+        Private Sub NextColumn()
+            m_ColumnsBottom = Math.Max(m_ColumnsBottom, m_Y)
+            m_Column += 1
+            If m_Column = m_ColumnCount Then
+                m_Column = 0
+                m_ColumnTop = m_BodyBottom
+                m_BodyBottom = m_ColumnTop + m_NextColumnHeight
+            End If
+            m_Y = m_ColumnTop
+            m_PageHasBody = False
+        End Sub
+
         Private Sub AddItems(ByVal items As List(Of PageItem), ByVal top As Single)
             For Each it As PageItem In items
-                m_Page.Items.Add(it.Shifted(m_Margins.Left, top))
+                m_Page.Items.Add(it.Shifted(m_Margins.Left + m_Column * m_ColumnPitch, top))
             Next
         End Sub
+
+        ''' <summary>The group kept together goes on to the top of the next column with what of it the column holds.</summary>
+        Private Sub MoveKeptToNextColumn()
+            Dim kept As List(Of PageItem) = m_Page.Items.GetRange(m_KeepFrom, m_Page.Items.Count - m_KeepFrom)
+            m_Page.Items.RemoveRange(m_KeepFrom, kept.Count)
+            Dim used As Single = m_Y - m_KeepTop
+            Dim fromLeft As Single = m_Column * m_ColumnPitch
+            m_Y = m_KeepTop
+            NextColumn()
+            For Each it As PageItem In kept
+                m_Page.Items.Add(it.Shifted(m_Column * m_ColumnPitch - fromLeft, m_ColumnTop - m_KeepTop))
+            Next
+            m_KeepTop = m_ColumnTop
+            m_Y = m_ColumnTop + used
+            m_PageHasBody = True
+        End Sub
+
+        ''' <summary>The room a fresh page (or column) gives a section.</summary>
+        Private Function FreshRoom() As Single
+            If m_Band Then Return If(m_ColumnCount > 1, m_NextColumnHeight, Single.MaxValue)
+            Return m_BodyBottom - m_BodyTop
+        End Function
 
         Private Sub PrintSection(ByVal sec As SectionReportModel.Section)
             Dim placed As List(Of PageItem) = Nothing
@@ -384,12 +463,15 @@ Namespace GrapeCity.ActiveReports
             If Not m_Band Then
                 If m_PendingNewPage AndAlso m_PageHasBody Then NewPage()
                 m_PendingNewPage = False
-                If (sec.NewPage = SectionReportModel.NewPage.Before OrElse sec.NewPage = SectionReportModel.NewPage.BeforeAfter) AndAlso m_PageHasBody Then NewPage()
             End If
+            ' The section formats first: its Format may set its NewPage, and the page it starts is headed after it.
             Dim items As List(Of PageItem) = FormatAndLayout(sec, height)
+            If Not m_Band AndAlso (sec.NewPage = SectionReportModel.NewPage.Before OrElse sec.NewPage = SectionReportModel.NewPage.BeforeAfter) AndAlso m_PageHasBody Then NewPage()
             If items Is Nothing Then Return
             placed = items
-            If Not m_Band AndAlso m_Y + height > m_BodyBottom AndAlso m_PageHasBody Then NewPage()
+            If m_ColumnCount > 1 AndAlso m_Y + height > m_BodyBottom AndAlso m_KeepFrom >= 0 AndAlso m_KeepTop > m_ColumnTop Then MoveKeptToNextColumn()
+            ' A section that fits no fresh page either starts where it is and goes on to the next pages.
+            If (Not m_Band OrElse m_ColumnCount > 1) AndAlso m_Y + height > m_BodyBottom AndAlso m_PageHasBody AndAlso height <= FreshRoom() Then NewPage()
             If m_Y + height <= m_BodyBottom Then
                 AddItems(items, m_Y)
                 m_Y += height
@@ -402,7 +484,7 @@ Namespace GrapeCity.ActiveReports
                     Dim later As New List(Of PageItem)()
                     For Each it As PageItem In rest
                         If it.Y - offset + it.Height <= room OrElse it.Y - offset <= 0 Then
-                            m_Page.Items.Add(it.Shifted(m_Margins.Left, m_Y - offset))
+                            m_Page.Items.Add(it.Shifted(m_Margins.Left + m_Column * m_ColumnPitch, m_Y - offset))
                         Else
                             later.Add(it)
                         End If
@@ -454,7 +536,10 @@ Namespace GrapeCity.ActiveReports
                     Dim sr As SubReport = DirectCast(c, SubReport)
                     If sr.Report Is Nothing Then Continue For
                     Dim h As Single
-                    Dim subItems As List(Of PageItem) = RunBand(sr.Report, m_Report, h)
+                    ' The room below the control on this page and on the next pages, which the band's columns fill.
+                    Dim roomFirst As Single = If(m_Band, m_RoomFirst, m_BodyBottom) - m_Y - c.Top
+                    Dim roomNext As Single = If(m_Band, m_RoomNext, m_BodyBottom - m_BodyTop) - c.Top
+                    Dim subItems As List(Of PageItem) = RunBand(sr.Report, m_Report, h, roomFirst, roomNext, TryCast(sec, Detail))
                     For Each it As PageItem In subItems
                         items.Add(it.Shifted(c.Left, c.Top))
                     Next

@@ -283,7 +283,8 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
                         b = Math.Max(ln.X1, ln.X2)
                     End If
                     Dim isBorder As Boolean = b - a < ColumnEpsilon AndAlso (Math.Abs(a - l) < ColumnEpsilon OrElse Math.Abs(a - r) < ColumnEpsilon)
-                    If a >= l - ColumnEpsilon AndAlso b <= r + ColumnEpsilon AndAlso Not isBorder Then
+                    ' 列の中の項目：左端と中央が列の中にある（見出しは列の区切り線を少しはみ出すことがある）
+                    If a >= l - ColumnEpsilon AndAlso (a + b) / 2 <= r AndAlso Not isBorder Then
                         ctrl.Visible = visible
                     End If
                 Next

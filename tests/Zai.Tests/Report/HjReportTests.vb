@@ -89,4 +89,18 @@ Public Class HjReportTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' 04-52 日別集計表 from its menu button, April typed, PDF and F9, with the test's April sale (普通預金 121,000 with
+    ''' its tax, 仮受消費税 11,000, 売上高 110,000): the accounts stand in columns across the page (the sub-report's 12
+    ''' columns), each its code at the head, and the sale's amounts on the day's one row.
+    ''' </summary>
+    <Fact>
+    Public Sub MenuPrintsTheAccountsAcrossAndTheSaleOnItsDay()
+        Dim result = J02GtOutputJobTests.Print("mnuHjHibetsuShukeiOutput", "ZaiHjHibetsuShukeiOutputEdit", "uclOutputMonth")
+        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
+        Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
+        Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuCode: 131\r?\n(?:\s*\[y=\s*\1 .*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox KamokuCode: 341\r?\n(?:\s*\[y=\s*\1 .*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox KamokuCode: 511\r?\n"), result.Text)
+        Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] TextBox Kingaku: 121,000\r?\n(?:\s*\[y=\s*\1 .*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox Kingaku: 11,000\r?\n(?:\s*\[y=\s*\1 .*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox Kingaku: 110,000\r?\n"), result.Text)
+    End Sub
+
 End Class

@@ -5,7 +5,7 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' <summary>
 ''' The two-period income statement and balance sheet (038 frmZaiGtNikiHikakuSonnekiOutput / TaishakuOutput): the menu
 ''' button opens the screen, September typed in both month boxes, PDF chosen and F9 print the report with this year's
-''' and last year's (same month) figures of the sales the basic check's test writes (110,000 and 50,000).
+''' and last year's (same month) figures of the sales the basic check's test writes (110,000 and 50,000), within the page.
 ''' </summary>
 <Collection("Database")>
 Public Class GtNikiHikakuOutputJobTests
@@ -34,6 +34,8 @@ Public Class GtNikiHikakuOutputJobTests
         Assert.Matches(New Regex(" " & zenki & "\r?$", RegexOptions.Multiline), text)
         ' The statement's last total line.
         Assert.Matches(New Regex(" KamokuName: " & total & "\r?$", RegexOptions.Multiline), text)
+        ' Every column within the page.
+        Assert.Empty(Printed.PastTheEdge(text))
     End Sub
 
 End Class

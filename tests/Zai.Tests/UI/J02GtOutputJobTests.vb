@@ -382,6 +382,42 @@ Public Class J02GtOutputJobTests
         Assert.Equal(output, result.Text.Contains("TextBox Koseihi: 100.0"))
     End Sub
 
+    ''' <summary>
+    ''' 02-54 on its account-style blank paper (F6, 用紙の種類 勘定式(白紙), 科目コード left at 出力しない): the income
+    ''' statement's page is titled 損益計算書, the title its own detail sets, and no ｺｰﾄﾞ heading stands over the code
+    ''' column left out. The paper is put back at the end.
+    ''' </summary>
+    <Fact>
+    Public Sub AccountStyleTrialBalanceTitlesTheIncomeStatementsPage()
+        Dim chose As Boolean
+        Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
+        Try
+            result = Print("mnuGtShisanhyoOutput", "ZaiGtKanjoshikiShisanhyoOutputEditControl", "uclFromOutputMonthID uclToOutputMonthID",
+                           Sub(screen)
+                               BMenuJob.Press(screen, 6)
+                               For Each month As String In {"uclFromOutputMonthID", "uclToOutputMonthID"}
+                                   DirectCast(screen.Controls.Find(month, True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                               Next
+                           End Sub,
+                           Function(f)
+                               If Not ChoosePaper(f, "cboShisanhyoPaperKbn", "勘定式(白紙)") Then Return False
+                               chose = True
+                               BMenuJob.Press(f, 12)
+                               Return True
+                           End Function)
+        Finally
+            Using con As SqlConnection = Connection.Create("Pap05DB")
+                con.Open()
+                Exec(con, "UPDATE M_ZaiOutputStyle SET ShisanhyoPaperKbn = N'1' WHERE JimushoID = '0001' AND NaibuID = 1")
+            End Using
+        End Try
+        Assert.True(chose, "出力様式 offered no paper 勘定式(白紙)")
+        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
+        Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
+        Assert.Matches(New Regex("TextBox Title_c1: 損  益  計  算  書\r?\n(?:(?!===).*\r?\n)*?.*TextBox KamokuName: 売　+上　+高"), result.Text)
+        Assert.DoesNotContain("Label lblCode_c3", result.Text)
+    End Sub
+
     ''' <summary>On a style dialog: chooses the paper of that name in its 用紙の種類 list (False if the dialog has no such list or choice).</summary>
     Private Shared Function ChoosePaper(dialog As Form, list As String, paper As String) As Boolean
         Dim found = dialog.Controls.Find(list, True)

@@ -83,6 +83,15 @@ Public Class ShTaxSheetJobTests
         Assert.Equal({"TotalKingaku: 110,000", "TotalKingakuGokei: 110,000", "TotalKingaku: 22,000", "TotalKingakuGokei: 22,000"}, totals)
     End Sub
 
+    ''' <summary>03-32 計算内訳表 after the same vouchers: the purchases' rate summary (仕入明細) sets the purchase's figures on its
+    ''' taxable row side by side, in the order of its columns (税抜 22,000, 消費税 2,200, 税込合計 24,200, its national tax 1,716).</summary>
+    <Fact>
+    Public Sub TheCalculationSheetsRateSummaryStandsInColumns()
+        Dim text As String = PrintedAfterASaleAndAPurchase("mnuShKeisanOutput", "ZaiShKeisanKazeiHyojunOutputEditControl")
+        Assert.Matches(New Regex("\[y=\s*([\d.]+) x=\s*([\d.]+) [^\]]*\] TextBox ShiireKazeiZeinuki: 22,000\r?\n(?:\s*\[y=\s*\1 .*\r?\n)*?\s*\[y=\s*\1 x=\s*(?!\2 )([\d.]+) [^\]]*\] TextBox ShiireKazeiShohizei: 2,200\r?\n" &
+                                 "(?:\s*\[y=\s*\1 .*\r?\n)*?\s*\[y=\s*\1 x=\s*(?!\3 )[\d.]+ [^\]]*\] TextBox ShiireKazeiZeikomiGokei: 24,200\r?\n(?:\s*\[y=\s*\1 .*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox ShiireKazeiShohizeiGokei: 1,716\r?\n"), text)
+    End Sub
+
     ''' <summary>03-42 証憑保存帳 after the same vouchers: F9 prints the purchase (課税仕入, 611 from 131, 22,000), not the sale.</summary>
     <Fact>
     Public Sub TheVoucherBookPrintsThePurchase()
