@@ -283,8 +283,34 @@ INSERT INTO M_ZaiReportCategory (JimushoID, NaibuID, CategoryKbn, ColorKbn, Last
 INSERT INTO M_ZaiReportCategory (JimushoID, NaibuID, CategoryKbn, ColorKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'1', N'0', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiReportCategory (JimushoID, NaibuID, CategoryKbn, ColorKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'2', N'0', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiReportCategory (JimushoID, NaibuID, CategoryKbn, ColorKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'3', N'0', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiColorSetting (JimushoID, ColorKbn, KeyWord, Color, ExColor, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'0', N'b1', N'#CCFFCC', 0, N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiColorSetting (JimushoID, ColorKbn, KeyWord, Color, ExColor, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'0', N'c1', N'#008000', 0, N'zai01', N'2026-04-01');
+-- the colours of each choice 01-42 offers (ColorKbn 0 緑, 1 青, 2 橙; 9 無 has none) and of the monochrome set a black-and-white
+-- print falls back to (3): per keyword, b1/b2 the detail rows' alternate shading, b3 the headings' shading, c1 the title and
+-- ruled lines, c2 the second text colour, c3 the headings' text (014 ZaiFwEditBase/ZaiFwAREditBase, 063's workbooks);
+-- Color for the printed reports (HTML), ExColor for the workbooks (the Excel palette's index, as the stand-in writes it)
+INSERT INTO M_ZaiColorSetting (JimushoID, ColorKbn, KeyWord, Color, ExColor, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'0', N'b1', N'#CCFFCC', 42, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiColorSetting (JimushoID, ColorKbn, KeyWord, Color, ExColor, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'0', N'b2', N'#FFFFFF', 9, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiColorSetting (JimushoID, ColorKbn, KeyWord, Color, ExColor, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'0', N'b3', N'#339966', 57, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiColorSetting (JimushoID, ColorKbn, KeyWord, Color, ExColor, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'0', N'c1', N'#008000', 17, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiColorSetting (JimushoID, ColorKbn, KeyWord, Color, ExColor, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'0', N'c2', N'#003300', 58, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiColorSetting (JimushoID, ColorKbn, KeyWord, Color, ExColor, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'0', N'c3', N'#FFFFFF', 9, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiColorSetting (JimushoID, ColorKbn, KeyWord, Color, ExColor, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'1', N'b1', N'#CCFFFF', 41, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiColorSetting (JimushoID, ColorKbn, KeyWord, Color, ExColor, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'1', N'b2', N'#FFFFFF', 9, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiColorSetting (JimushoID, ColorKbn, KeyWord, Color, ExColor, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'1', N'b3', N'#3366FF', 48, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiColorSetting (JimushoID, ColorKbn, KeyWord, Color, ExColor, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'1', N'c1', N'#0000FF', 12, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiColorSetting (JimushoID, ColorKbn, KeyWord, Color, ExColor, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'1', N'c2', N'#000080', 18, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiColorSetting (JimushoID, ColorKbn, KeyWord, Color, ExColor, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'1', N'c3', N'#FFFFFF', 9, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiColorSetting (JimushoID, ColorKbn, KeyWord, Color, ExColor, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'2', N'b1', N'#FFCC99', 47, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiColorSetting (JimushoID, ColorKbn, KeyWord, Color, ExColor, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'2', N'b2', N'#FFFFFF', 9, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiColorSetting (JimushoID, ColorKbn, KeyWord, Color, ExColor, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'2', N'b3', N'#FF9900', 52, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiColorSetting (JimushoID, ColorKbn, KeyWord, Color, ExColor, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'2', N'c1', N'#FF6600', 53, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiColorSetting (JimushoID, ColorKbn, KeyWord, Color, ExColor, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'2', N'c2', N'#993300', 60, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiColorSetting (JimushoID, ColorKbn, KeyWord, Color, ExColor, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'2', N'c3', N'#FFFFFF', 9, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiColorSetting (JimushoID, ColorKbn, KeyWord, Color, ExColor, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'3', N'b1', N'#C0C0C0', 22, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiColorSetting (JimushoID, ColorKbn, KeyWord, Color, ExColor, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'3', N'b2', N'#FFFFFF', 9, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiColorSetting (JimushoID, ColorKbn, KeyWord, Color, ExColor, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'3', N'b3', N'#808080', 23, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiColorSetting (JimushoID, ColorKbn, KeyWord, Color, ExColor, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'3', N'c1', N'#000000', 8, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiColorSetting (JimushoID, ColorKbn, KeyWord, Color, ExColor, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'3', N'c2', N'#000000', 8, N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiColorSetting (JimushoID, ColorKbn, KeyWord, Color, ExColor, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'3', N'c3', N'#FFFFFF', 9, N'zai01', N'2026-04-01');
 
 -- the user's online-service account (the fintech stand-in, stubs/FintechApi, is started knowing it: zai01web:zai01pass)
 INSERT INTO M_FwkHirobaLogin (HirobaUserID, HirobaPassword, JimushoID, UserID, LastUpdateUserID, LastUpdateTime) VALUES (N'zai01web', N'zai01pass', N'0001', N'zai01', N'zai01', N'2026-04-01');
@@ -378,6 +404,21 @@ UPDATE M_ZaiOutputStyle SET YosanKanriHyoKessanShiwakeKbn = 0, YosanKanriHyoTann
 -- the BS/PL composition chart's unit at its style page's default ('0' 円, 058 frmZaiFw2BsPlKoseiSettei, 06-41's F6 出力様式,
 -- refused NULL with 予約印刷時の金額単位にエラーデータがあります。; no output reads the unit)
 UPDATE M_ZaiOutputStyle SET BSPLKoseiTanniKbn = N'0' WHERE JimushoID = N'0001' AND NaibuID = 1;
+-- the rest of the style columns a job reads, at the choice their style screen shows for the empty value (its default: the
+-- branch its load takes for any other value) and, where it shows none, at its first choice; NULL read as "" matched no choice
+-- of the outputs: 02-58 stopped converting "" to a number (RengetsuPL/BS, NikiHikaku, KeieiShindan units), 02-36 printed with
+-- no 出力の方法 and no 摘要 (FurikaeOutputKbn, 058 frmZaiFw2FuriKaeDenpyoYoshikiSettei shows 自動 '2'), 03-32/03-34 printed no
+-- sub-account line (設定に従う '2', frmZaiFw2ShKeisanUchiwakeYoshikiSettei/ShKamokuShukeihyoYoshikiSettei), 05-37's account
+-- rows no 借方/貸方 (ShisanhyoSonekiKariKashiKbn '0' 相殺, frmZaiFw2ShisanhyoYoshikiSettei); the sticky-note colour '0' すべて
+-- (read only with the sticky-note check on), the graph colours at their combos' first item (the screens showed none), the
+-- manufacturing statement's title as its template sheet is named (the outputs print it and rename the sheet to it). Left
+-- NULL: the bit columns (read as False, the choice the screens show for it), the free texts 経営診断 大分類名/小分類名, and
+-- the *ZeigakuGedanOutputKbn of 振替伝票, the error checks and 仕訳辞書, which no code reads
+UPDATE M_ZaiOutputStyle SET FurikaeOutputKbn = N'2', FurikaeKingakuFontSizeKbn = N'0', MotoKingakuFontSizeKbn = N'0', NikkiKazeiKbnOutputKbn = N'0', NikkiZeigakuGedanOutputKbn = N'0', MotoZeigakuGedanOutputKbn = N'0', HozonchoZeigakuGedanOutputKbn = N'0', ShKamokuUchiwakeZeigakuGedanOutputKbn = N'0', MotoPageRenbanKbn = N'1', MotoAiteShokuchiKbn = N'0', MotoKazeiKbnOutputKbn = N'0', MotoKazeiKbnRyakuShikiOutputKbn = N'1', DaichoKazeiKbnOutputKbn = N'0', DaichoKazeiKbnRyakuShikiOutputKbn = N'1' WHERE JimushoID = N'0001' AND NaibuID = 1;
+UPDATE M_ZaiOutputStyle SET ShisanhyoPrintYoyakuTaniKbn = N'0', ShisanhyoPrintYoyakuKessanSiwakeKbn = N'0', ShisanhyoSonekiKariKashiKbn = N'0', ColorKbn = N'0', ShisanhyoUchiwakeOutputBashoKbn = N'0', ShosaiSeizogenkaHyodai = N'製造原価報告書', NikiHikakuShisanhyoGensonSonshitsuKbn = N'0', ShKeisanUchiHojoMeisaiOutputKbn = N'2', ShKamokuShukeiHojoMeisaiOutputKbn = N'2', HikakuKessanYoshiShuruiKbn = N'1', HikakuKessanSeizoGenkaKoseihiBunbo = N'0' WHERE JimushoID = N'0001' AND NaibuID = 1;
+UPDATE M_ZaiOutputStyle SET RengetsuBSPrintYoyakuTanniKbn = N'0', RengetsuPLPrintYoyakuKessanShiwakeKbn = N'0', RengetsuPLPrintYoyakuTanniKbn = N'2', RengetsuPLSeizoGenkaKoseihiBunbo = N'0', RengetsuPLKessanKingakuOutput = N'0', KeieiShindanTanniKbn = N'2', NikiHikakuTaishakuTanniKbn = N'1', NikiHikakuTaishakuZenkiOutput = N'1', NikiHikakuSonnekiTanniKbn = N'1', NikiHikakuSonnekiZenkiOutput = N'1', NikiHikakuSonnekiSeizoGenkaKoseihiBunbo = N'1' WHERE JimushoID = N'0001' AND NaibuID = 1;
+UPDATE M_ZaiOutputStyle SET BunkiZenkiOutput = N'0', BunkiTanniKbn = N'0', GyosekiYosokuchiKbn = N'0', GyosekiTanniKbn = N'0', SankiBSKoseizuZenkiOutput = N'0', SankiBSKoseizuTanniKbn = N'0', SankiPLKoseizuZenkiOutput = N'0', SankiPLKoseizuTanniKbn = N'0', ZchartYosokuchiKbn = N'0', ZchartTanniKbn = N'0', TsukibetsuKeishikiKbn = N'0', TsukibetsuShukeiKbn = N'0', TsukibetsuTanniKbn = N'0', TsukibetsuGraphColorToki = N'1', TsukibetsuGraphColorZenki = N'1', TsukibetsuGraphColorZenzenki = N'1', TsukibetsuGraphPatternToki = N'0', TsukibetsuGraphPatternZenki = N'0', TsukibetsuGraphPatternZenzenki = N'0' WHERE JimushoID = N'0001' AND NaibuID = 1;
+UPDATE M_ZaiOutputStyle SET GokiZenkiOutput = N'0', GokiTanniKbn = N'0', GokiBarGraphColorJunUriagedaka = N'1', GokiBarGraphColorUriageGenka = N'1', GokiBarGraphColorUriageRieki = N'1', GokiBarGraphColorHankanhi = N'1', GokiBarGraphColorEigyoRieki = N'1', GokiLineGraphColorUriageRieki = N'1', GokiLineGraphColorEigyoRieki = N'1', GokiLineGraphColorKeieiRieki = N'1', GokiBarGraphPatternJunUriagedaka = N'0', GokiBarGraphPatternUriageGenka = N'0', GokiBarGraphPatternUriageRieki = N'0', GokiBarGraphPatternHankanhi = N'0', GokiBarGraphPatternEigyoRieki = N'0', GokiLineGraphPatternUriageRieki = N'0', GokiLineGraphPatternEigyoRieki = N'0', GokiLineGraphPatternKeieiRieki = N'0' WHERE JimushoID = N'0001' AND NaibuID = 1;
 
 -- the client's closing statement (M_ZaiKessansho), as client creation makes it with nothing entered: of the values 006
 -- frmZaiKsHyoshi.CreateKessanshoInitialData gives a client without the row, the statements' titles the cover prints, the
@@ -1122,7 +1163,7 @@ INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUs
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_InvoiceTokurei', N'', N'インボイスの特例の指定が正しくありません。', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_InyoZeiritsu', N'', N'{Name}の税率は引用できません。', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_JalnorexIDPasswordSetting', N'', N'IDとパスワードが設定されていません。', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_JiOver', N'', N'至の月が自の月より前です。', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_JiOver', N'', N'範囲の至が自より前です。', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_JigyoAppointment', N'', N'事業区分が正しくありません。', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_JigyonendoHanni', N'', N'事業年度の範囲外の月です。', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_KaikeiDataChushutsuInputTsuki', N'', N'抽出する月を入力してください。', N'zai01', N'2026-04-01');
@@ -1694,7 +1735,9 @@ INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, 
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeKurinobeShisan', N'16', N'0', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeJigyonushiKashi', N'17', N'0', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeJigyonushiKari', N'27', N'0', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeKyuyohi', N'51', N'0', N'zai01', N'2026-04-01');
+-- the salaries' range (01-71's 上期給与等支払額, the medical analysis' 給与費): a salary element under 販管費 ('52', RangeHankanhi,
+-- which holds 741), which no seeded account has; '51' was 611 仕入高's element (RangeUriagegenka), so 仕入高 counted as salaries
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeKyuyohi', N'521', N'0', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeZairyohi', N'61', N'0', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeRomuhi', N'62', N'0', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeGaichuhi', N'63', N'0', N'zai01', N'2026-04-01');

@@ -24,6 +24,10 @@ Namespace ExcelCreator
         Public FontPoint As Double = 11
         Public FontStyle As Integer
         Public BackColor As xlColor = xlColor.Automatic
+        Public FontColor As xlColor = xlColor.Automatic
+        ''' <summary>The cell's ruled lines: style (xlBorderStyle, None for no line) and colour of each edge.</summary>
+        Public LeftStyle, RightStyle, TopStyle, BottomStyle As xlBorderStyle
+        Public LeftColor, RightColor, TopColor, BottomColor As xlColor
 
         Public Function Clone() As XlsCellData
             Return DirectCast(MemberwiseClone(), XlsCellData)
@@ -31,7 +35,8 @@ Namespace ExcelCreator
 
         ''' <summary>The attributes alone, as a key for the styles part.</summary>
         Public Function StyleKey() As String
-            Return String.Join(ChrW(1), Format, CInt(PosHorz), CInt(PosVert), Fit, Wrap, FontPoint, FontStyle, CInt(BackColor))
+            Return String.Join(ChrW(1), Format, CInt(PosHorz), CInt(PosVert), Fit, Wrap, FontPoint, FontStyle, CInt(BackColor), CInt(FontColor),
+                               CInt(LeftStyle), CInt(LeftColor), CInt(RightStyle), CInt(RightColor), CInt(TopStyle), CInt(TopColor), CInt(BottomStyle), CInt(BottomColor))
         End Function
     End Class
 

@@ -362,6 +362,35 @@ Namespace ExcelCreator
                 ForAll(Sub(d) d.BackColor = value)
             End Set
         End Property
+
+        ''' <summary>Font colour (palette index).</summary>
+        Public Property FontColor As xlColor
+            Get
+                Return First().FontColor
+            End Get
+            Set(ByVal value As xlColor)
+                ForAll(Sub(d) d.FontColor = value)
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Rules lines of a style and colour: round the range (Box), on every cell's edges (Ltc), on one outer edge of the
+        ''' range (Top, Bottom, Left, Right) or between its rows or columns (InsideH, InsideV).
+        ''' </summary>
+        Public Sub Box(ByVal type As xlBoxPlace, ByVal style As xlBorderStyle, ByVal color As xlColor)
+            For Each rc As Integer() In m_Range.Cells()
+                Dim r As Integer = rc(0), c As Integer = rc(1)
+                Dim d As XlsCellData = m_Sheet.GetOrAdd(r, c)
+                Dim top As Boolean = type = xlBoxPlace.Ltc OrElse (r = m_Range.Row1 AndAlso (type = xlBoxPlace.Box OrElse type = xlBoxPlace.Top)) OrElse (r > m_Range.Row1 AndAlso type = xlBoxPlace.InsideH)
+                Dim bottom As Boolean = type = xlBoxPlace.Ltc OrElse (r = m_Range.Row2 AndAlso (type = xlBoxPlace.Box OrElse type = xlBoxPlace.Bottom))
+                Dim left As Boolean = type = xlBoxPlace.Ltc OrElse (c = m_Range.Col1 AndAlso (type = xlBoxPlace.Box OrElse type = xlBoxPlace.Left)) OrElse (c > m_Range.Col1 AndAlso type = xlBoxPlace.InsideV)
+                Dim right As Boolean = type = xlBoxPlace.Ltc OrElse (c = m_Range.Col2 AndAlso (type = xlBoxPlace.Box OrElse type = xlBoxPlace.Right))
+                If top Then d.TopStyle = style : d.TopColor = color
+                If bottom Then d.BottomStyle = style : d.BottomColor = color
+                If left Then d.LeftStyle = style : d.LeftColor = color
+                If right Then d.RightStyle = style : d.RightColor = color
+            Next
+        End Sub
     End Class
 
     ''' <summary>Horizontal alignment; several names stand for each alignment.</summary>
@@ -406,6 +435,31 @@ Namespace ExcelCreator
     ''' <summary>Palette colour index (callers cast a number to it).</summary>
     Public Enum xlColor
         Automatic = 0
+    End Enum
+
+    ''' <summary>Where XlsAttr.Box rules its lines.</summary>
+    Public Enum xlBoxPlace
+        Box = 0
+        Ltc = 1
+        Top = 2
+        Bottom = 3
+        Left = 4
+        Right = 5
+        InsideH = 6
+        InsideV = 7
+    End Enum
+
+    ''' <summary>A ruled line's style.</summary>
+    Public Enum xlBorderStyle
+        None = 0
+        Thin = 1
+        Dotted = 2
+        Hair = 3
+        [Double] = 4
+        Medium = 5
+        Thick = 6
+        Dashed = 7
+        DashDot = 8
     End Enum
 
 End Namespace

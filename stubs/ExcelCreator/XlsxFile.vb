@@ -156,10 +156,24 @@ Namespace ExcelCreator
                 TypeOf v Is Long OrElse TypeOf v Is Short OrElse TypeOf v Is Byte
         End Function
 
+        ''' <summary>A colour element: the palette index, or automatic (a line's; a font's Automatic writes none).</summary>
+        Private Shared Function ColorXml(ByVal color As xlColor, ByVal auto As Boolean) As String
+            If color <> xlColor.Automatic Then Return String.Format("<color indexed=""{0}""/>", CInt(color))
+            Return If(auto, "<color auto=""1""/>", "")
+        End Function
+
+        ''' <summary>One edge of a cell's border: its line style and colour, or an empty edge.</summary>
+        Private Shared Function EdgeXml(ByVal edge As String, ByVal style As xlBorderStyle, ByVal color As xlColor) As String
+            Dim names As String() = {"", "thin", "dotted", "hair", "double", "medium", "thick", "dashed", "dashDot"}
+            If style <= xlBorderStyle.None OrElse CInt(style) >= names.Length Then Return "<" & edge & "/>"
+            Return "<" & edge & " style=""" & names(CInt(style)) & """>" & ColorXml(color, True) & "</" & edge & ">"
+        End Function
+
         Private Shared Function StylesXml(ByVal styles As List(Of XlsCellData)) As String
             Dim numFmts As New List(Of String)()
             Dim fonts As New List(Of String)()
             Dim fills As New List(Of String) From {"<fill><patternFill patternType=""none""/></fill>", "<fill><patternFill patternType=""gray125""/></fill>"}
+            Dim borders As New List(Of String) From {"<border><left/><right/><top/><bottom/><diagonal/></border>"}
             Dim xfs As New StringBuilder()
             For Each d As XlsCellData In styles
                 Dim numFmtId As Integer = 0
@@ -168,8 +182,8 @@ Namespace ExcelCreator
                     If i < 0 Then numFmts.Add(d.Format) : i = numFmts.Count - 1
                     numFmtId = 164 + i
                 End If
-                Dim font As String = String.Format(Inv, "<font>{0}{1}<sz val=""{2}""/><name val=""Calibri""/></font>",
-                    If((d.FontStyle And 1) <> 0, "<b/>", ""), If((d.FontStyle And 2) <> 0, "<i/>", ""), d.FontPoint)
+                Dim font As String = String.Format(Inv, "<font>{0}{1}<sz val=""{2}""/>{3}<name val=""Calibri""/></font>",
+                    If((d.FontStyle And 1) <> 0, "<b/>", ""), If((d.FontStyle And 2) <> 0, "<i/>", ""), d.FontPoint, ColorXml(d.FontColor, False))
                 Dim fontId As Integer = fonts.IndexOf(font)
                 If fontId < 0 Then fonts.Add(font) : fontId = fonts.Count - 1
                 Dim fillId As Integer = 0
@@ -178,6 +192,10 @@ Namespace ExcelCreator
                     fillId = fills.IndexOf(fill)
                     If fillId < 0 Then fills.Add(fill) : fillId = fills.Count - 1
                 End If
+                Dim border As String = "<border>" & EdgeXml("left", d.LeftStyle, d.LeftColor) & EdgeXml("right", d.RightStyle, d.RightColor) &
+                    EdgeXml("top", d.TopStyle, d.TopColor) & EdgeXml("bottom", d.BottomStyle, d.BottomColor) & "<diagonal/></border>"
+                Dim borderId As Integer = borders.IndexOf(border)
+                If borderId < 0 Then borders.Add(border) : borderId = borders.Count - 1
                 Dim horz As String = ""
                 Select Case d.PosHorz
                     Case xlPosHorz.Left : horz = "left"
@@ -191,7 +209,7 @@ Namespace ExcelCreator
                 Dim vert As String = If(d.PosVert = xlPosVert.Top, "top", If(d.PosVert = xlPosVert.Center, "center", ""))
                 Dim align As String = "<alignment" & If(horz <> "", " horizontal=""" & horz & """", "") & If(vert <> "", " vertical=""" & vert & """", "") &
                     If(d.Wrap, " wrapText=""1""", "") & If(d.Fit, " shrinkToFit=""1""", "") & "/>"
-                xfs.AppendFormat("<xf numFmtId=""{0}"" fontId=""{1}"" fillId=""{2}"" borderId=""0"" xfId=""0"" applyNumberFormat=""1"" applyFont=""1"" applyFill=""1"" applyAlignment=""1"">{3}</xf>", numFmtId, fontId, fillId, align)
+                xfs.AppendFormat("<xf numFmtId=""{0}"" fontId=""{1}"" fillId=""{2}"" borderId=""{4}"" xfId=""0"" applyNumberFormat=""1"" applyFont=""1"" applyFill=""1"" applyBorder=""1"" applyAlignment=""1"">{3}</xf>", numFmtId, fontId, fillId, align, borderId)
             Next
             Dim sb As New StringBuilder("<?xml version=""1.0"" encoding=""UTF-8"" standalone=""yes""?><styleSheet xmlns=""http://schemas.openxmlformats.org/spreadsheetml/2006/main"">")
             If numFmts.Count > 0 Then
@@ -203,7 +221,7 @@ Namespace ExcelCreator
             End If
             sb.AppendFormat("<fonts count=""{0}"">{1}</fonts>", fonts.Count, String.Concat(fonts))
             sb.AppendFormat("<fills count=""{0}"">{1}</fills>", fills.Count, String.Concat(fills))
-            sb.Append("<borders count=""1""><border><left/><right/><top/><bottom/><diagonal/></border></borders>")
+            sb.AppendFormat("<borders count=""{0}"">{1}</borders>", borders.Count, String.Concat(borders))
             sb.Append("<cellStyleXfs count=""1""><xf numFmtId=""0"" fontId=""0"" fillId=""0"" borderId=""0""/></cellStyleXfs>")
             sb.AppendFormat("<cellXfs count=""{0}"">{1}</cellXfs>", styles.Count, xfs)
             sb.Append("<cellStyles count=""1""><cellStyle name=""Normal"" xfId=""0"" builtinId=""0""/></cellStyles></styleSheet>")

@@ -86,10 +86,25 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
         End Function
 
         ''' <summary>
-        ''' 範囲に罫線を引く（このブックの書き出しは罫線を持たないので、範囲の確認のみ）
+        ''' 範囲に罫線を引く（position は FwkConst.xlBoxType：外枠、全て、外側の下・左・上。color は Excelの色番号、負は自動）
         ''' </summary>
         Public Sub LineSetting(ByVal address As String, ByVal position As Integer, ByVal style As Integer, ByVal color As Integer)
-            m_XlsCreator.Cell(address)
+            Dim boxes As ExcelCreator.xlBoxPlace() = {ExcelCreator.xlBoxPlace.Box, ExcelCreator.xlBoxPlace.Ltc, ExcelCreator.xlBoxPlace.Bottom, ExcelCreator.xlBoxPlace.Left, ExcelCreator.xlBoxPlace.Top}
+            If position < 0 OrElse position >= boxes.Length Then
+                m_XlsCreator.Cell(address)
+                Return
+            End If
+            m_XlsCreator.Cell(address).Attr.Box(boxes(position), CType(style, ExcelCreator.xlBorderStyle), CType(Math.Max(color, 0), ExcelCreator.xlColor))
+        End Sub
+
+        ''' <summary>範囲の一辺（上・下・左・右）または内側（横・縦）に罫線を引く（color は Excelの色番号、負は自動）</summary>
+        Public Sub LineSetting(ByVal address As String, ByVal position As FwkConst.LinePosition, ByVal style As Integer, ByVal color As Integer)
+            Dim lines As ExcelCreator.xlBoxPlace() = {ExcelCreator.xlBoxPlace.Top, ExcelCreator.xlBoxPlace.Bottom, ExcelCreator.xlBoxPlace.Left, ExcelCreator.xlBoxPlace.Right, ExcelCreator.xlBoxPlace.InsideH, ExcelCreator.xlBoxPlace.InsideV}
+            If position < 0 OrElse position >= lines.Length Then
+                m_XlsCreator.Cell(address)
+                Return
+            End If
+            m_XlsCreator.Cell(address).Attr.Box(lines(position), CType(style, ExcelCreator.xlBorderStyle), CType(Math.Max(color, 0), ExcelCreator.xlColor))
         End Sub
 
         ''' <summary>範囲の背景色（Excelの色番号）</summary>
@@ -100,9 +115,12 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
             m_XlsCreator.Cell(address).Attr.BackColor = CType(exColor, ExcelCreator.xlColor)
         End Sub
 
-        ''' <summary>範囲の文字色（Excelの色番号、このブックの書き出しは文字色を持たない）</summary>
+        ''' <summary>範囲の文字色（Excelの色番号）</summary>
         Public Sub ForeColorSetting(ByVal address As String, ByVal exColor As Integer)
-            m_XlsCreator.Cell(address)
+            If exColor < 0 Then
+                Return
+            End If
+            m_XlsCreator.Cell(address).Attr.FontColor = CType(exColor, ExcelCreator.xlColor)
         End Sub
 
         ''' <summary>列を削除する（0始まりの列番号から count 列）</summary>

@@ -94,13 +94,16 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
         Public Function GetPrintSetting(ByVal printerName As String) As PrintSetting
             Dim setting As New PrintSetting()
             setting.PrinterName = If(String.IsNullOrEmpty(printerName), DefaultPrinter, printerName)
-            setting.Color = ReportCommonInfo.Instance.Color
+            ' カラーで出力する指定のほか、ファイル（PDF・Excel）と画面への出力はプリンタによらずカラー
+            setting.Color = ReportCommonInfo.Instance.Color OrElse ReportCommonInfo.Instance.OutputSyurui <> OutputSyurui.Print
             Try
                 Dim printer As New System.Drawing.Printing.PrinterSettings()
                 If Not String.IsNullOrEmpty(setting.PrinterName) Then
                     printer.PrinterName = setting.PrinterName
                 End If
                 setting.DuplexPrint = printer.IsValid AndAlso printer.CanDuplex
+                ' カラーのプリンタへの印刷もカラー
+                setting.Color = setting.Color OrElse (printer.IsValid AndAlso printer.SupportsColor)
             Catch ex As Exception
                 ' この端末にプリンタがない
                 setting.DuplexPrint = False

@@ -1,3 +1,4 @@
+Imports System.Text.RegularExpressions
 Imports Jalnorex.Ixvorio.Framework.UI
 
 ''' <summary>
@@ -74,6 +75,46 @@ Public Class BBmHaifuritsuInputJobTests
         Assert.True(closed)
         Assert.Equal("1", CStr(basis))
         Assert.Equal(1D, CDec(rate))
+    End Sub
+
+    ''' <summary>
+    ''' 出力指示 (F9) on the rates the screen shows as 60.0 / 40.0 (stored as 0.6 / 0.4), then 印刷 (F9, PDF) in its dialog: the
+    ''' list prints each rate as the screen reads it, in percent.
+    ''' </summary>
+    <Fact>
+    Public Sub PrintedRateReadsAsTheScreens()
+        Dim texts As String() = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If Not TypeOf f Is Jalnorex.Ixvorio.Zai.Bm.UI.frmZaiBmHaifuritsuOutput Then Return False
+                                    DirectCast(f.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                    BMenuJob.Press(f, 9)
+                                    Return False
+                                End Function)
+        ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}},
+            Sub()
+                Try
+                    Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, @p0, 'K35', N'K35共通', '', '1', '0', '0', '0', 1)", Kyotsuhi)
+                    For Each share In {New With {.Bumon = Target, .Rate = 0.6D}, New With {.Bumon = Target + 1, .Rate = 0.4D}}
+                        Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, @p0, @p1, N'部門', '', '0', '0', '0', '0', 1)", share.Bumon, "T" & (share.Bumon - 99300))
+                        Db.Exec("INSERT INTO M_ZaiBumonHaifuShukei (JimushoID, NaibuID, BumonNaibuID, HaihusakiBumonNaibuID, KyotsuhiBumon) VALUES ('0001', 1, @p0, @p1, '1')", Kyotsuhi, share.Bumon)
+                        Db.Exec("INSERT INTO M_ZaiBumonHaifuritsu (JimushoID, NaibuID, BumonNaibuID, KamokuNaibuID, HaihusakiBumonNaibuID, Haifuritsu) VALUES ('0001', 1, @p0, 7, @p1, @p2)", Kyotsuhi, share.Bumon, share.Rate)
+                    Next
+                    Db.Exec("INSERT INTO M_ZaiHaifuKijun (JimushoID, NaibuID, BumonNaibuID, KamokuNaibuID, HaifuKijunCode) VALUES ('0001', 1, @p0, 7, '1')", Kyotsuhi)
+                    texts = Printed.Reports("ZaiBmHaifuritsuOutputEdit", Sub() job.Run("mnuBmHaifuritsuInput", Sub(screen)
+                                                                                                                   J02SwJobTests.Keyboard(screen, "K35~")
+                                                                                                                   BMenuJob.Press(screen, 9)
+                                                                                                               End Sub))
+                Finally
+                    Db.Exec("DELETE FROM M_ZaiBumonHaifuritsu WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", Kyotsuhi)
+                    Db.Exec("DELETE FROM M_ZaiHaifuKijun WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", Kyotsuhi)
+                    Db.Exec("DELETE FROM M_ZaiBumonHaifuShukei WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", Kyotsuhi)
+                    Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID IN (@p0, @p1, @p2)", Kyotsuhi, Target, Target + 1)
+                End Try
+            End Sub)
+        Assert.Empty(job.Errors)
+        Dim text As String = texts.Single()
+        Assert.Matches(New Regex(" TextBox Haifuritsu: 60\.0%\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" TextBox Haifuritsu: 40\.0%\r?$", RegexOptions.Multiline), text)
     End Sub
 
     ''' <summary>

@@ -1,3 +1,4 @@
+Imports System.Text.RegularExpressions
 Imports System.Data.SqlClient
 Imports Jalnorex.Ixvorio.Framework.DataAccess
 Imports Jalnorex.Ixvorio.Framework.UI
@@ -123,7 +124,7 @@ Public Class BBmZandakaInputJobTests
 
     ''' <summary>
     ''' 出力指示 (F9) of 05-37 from its menu button, after the department code is typed: the print dialog's 月別 (April) or
-    ''' 連月, PDF and 印刷 (F9) print the department's April voucher (支払手数料 6,161) on the balance list
+    ''' 連月, PDF and 印刷 (F9) print the department's April voucher (支払手数料 6,161, its debit on 月別's account row) on the balance list
     ''' (ZaiBmZandakaTangetsuOutputEdit / ZaiBmZandakaRengetsuOutputEdit, which no part held; the department balances'
     ''' function gave no KariKashiKbn, and the SQL stand-in answered its query with "Internal connection fatal error").
     ''' </summary>
@@ -164,6 +165,8 @@ Public Class BBmZandakaInputJobTests
         Assert.Contains("BumonName: B37部門", text)
         Assert.Contains("KamokuName: 支払手数料", text)
         Assert.Contains(amount, text)
+        ' the monthly list's account row prints its debit (the output style as seeded, 借方/貸方 相殺して出力)
+        If style = "optOutputStyle0" Then Assert.Matches(New Regex("KamokuCode: 741\r?\n.*\r?\n.*\r?\n.* KarikataHasseiGaku: 6,161\r?$", RegexOptions.Multiline), text)
         Assert.Empty(Printed.PastTheEdge(text))
     End Sub
 

@@ -9,7 +9,7 @@ Namespace UI
     ''' <summary>
     ''' The transfer-slip output screen (mnuSwFurikaeDenpyoOutput, frmZaiSwFurikaeDenpyoOutput): F9 with May as
     ''' the output months and PDF chosen prints the month's vouchers (the screen opened by its menu button) on transfer slips; a voucher 741/131 of 8,642
-    ''' written for 20 May is on the printed slip.
+    ''' written for 20 May is on the printed slip with its 摘要.
     ''' </summary>
     <Collection("Database")>
     Public Class M2SwFurikaeDenpyoOutputTests
@@ -63,6 +63,8 @@ Namespace UI
                                     SingleOrDefault(Function(t) t.StartsWith("Report: ZaiSwFurikaeDenpyoOutputEdit"))
             Assert.True(printed IsNot Nothing, "no transfer slip was printed")
             Assert.Contains("8,642", printed)
+            ' its 摘要 too, with the output style as seeded (出力の方法 自動, the choice its style page shows first)
+            Assert.Contains("furikae", printed)
         End Sub
 
     End Class

@@ -36,6 +36,33 @@ Namespace UI
             Assert.Contains("YoyakuGroupCode <> 'KbRengetsuSonnekihyo'", medical)
         End Sub
 
+        ''' <summary>
+        ''' 02-58 from its menu button with 試算表 reserved for every month (as 01-51 stores it) and the output styles as seeded:
+        ''' April typed lists it, and F9 prints the reservation without an error (the style's reservation units and closing-entry kinds are numbers).
+        ''' </summary>
+        <Fact>
+        Public Sub F9PrintsTheReservedTrialBalance()
+            Dim job As New BMenuJob(Function(f) False)
+            Dim listed As Integer
+            Dim copies As String = String.Join(", ", Enumerable.Range(1, 13).Select(Function(n) "NumberOfCopy" & n & " = N'1'"))
+            Try
+                Db.Exec("UPDATE M_ZaiPrintYoyaku SET " & copies & " WHERE JimushoID = '0001' AND NaibuID = 1 AND YoyakuGroupCode = 'DummyShisanhyo'")
+                job.Run("mnuGtYoyakuRenzokuOutput", Sub(screen)
+                                                        ' April typed in 出力月 lists the reservations of the month
+                                                        Dim month As Control = screen.Controls.Find("uclMonth", True).Single()
+                                                        J02SwJobTests.TypeInto(month.Controls.Find("txtTsukiAppoint", True).Single(), "4")
+                                                        PMsPage01JobTests.Validated(month)
+                                                        listed = DirectCast(screen.Controls.Find("shtReportList", True).Single(), JalnorexSheetEx).MaxRows
+                                                        BMenuJob.Press(screen, 9)
+                                                    End Sub)
+            Finally
+                Db.Exec("UPDATE M_ZaiPrintYoyaku SET " & copies.Replace("N'1'", "N'0'") & " WHERE JimushoID = '0001' AND NaibuID = 1 AND YoyakuGroupCode = 'DummyShisanhyo'")
+            End Try
+            Assert.True(job.Errors.Count = 0, String.Join(vbLf, job.Errors))
+            Assert.Equal(1, listed)
+            Assert.DoesNotContain(job.Messages, Function(m) m.Contains("例外"))
+        End Sub
+
         ''' <summary>Opens the screen from the menu and returns the reservation filter its Load set.</summary>
         Private Shared Function LoadedFilter() As String
             Dim filter As String = Nothing

@@ -267,6 +267,27 @@ Public Class PMsPage01JobTests
         Assert.Equal("URIAGE1", stored)
     End Sub
 
+    ''' <summary>
+    ''' 01-34 出力指示 (F9), its account range typed reversed (611 ~ 111), 印刷 (F9): refused with words for a range whose
+    ''' 至 is before its 自.
+    ''' </summary>
+    <Fact>
+    Public Sub ReversedAccountRangeIsRefusedInRangeWords()
+        Dim job As New BMenuJob(Function(f)
+                                    If Not TypeOf f Is Jalnorex.Ixvorio.Zai.Ms.UI.frmZaiMsTekiyoOutput Then Return False
+                                    For Each typed In {New With {.Name = "uclFromKamokuCode", .Code = "611"}, New With {.Name = "uclToKamokuCode", .Code = "111"}}
+                                        Dim code As Control = f.Controls.Find(typed.Name, True).Single()
+                                        J02SwJobTests.TypeInto(code, typed.Code)
+                                        Validated(code)
+                                    Next
+                                    BMenuJob.Press(f, 9)
+                                    Return False
+                                End Function)
+        job.Run("mnuMsTekiyoInput", Sub(screen) BMenuJob.Press(screen, 9))
+        Assert.Empty(job.Errors)
+        Assert.Contains(job.Messages, Function(m) m.Contains("範囲の至が自より前です。"))
+    End Sub
+
     Private Shared Function Descendants(ByVal parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
     End Function

@@ -36,6 +36,27 @@ Public Class PShKcJobTests
         Assert.Equal("1", stored)
     End Sub
 
+    ''' <summary>01-71 データ引用 (F9, Yes) after a purchase of 22,000 (611 仕入高) in April: 上期給与等支払額 counts no purchase.</summary>
+    <Fact>
+    Public Sub QuotedFirstHalfSalariesLeaveOutPurchases()
+        Dim salaries As Object = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            PMsPage01JobTests.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
+                                   "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
+                                   "VALUES ('0001', 1, 99171, 0, '0', 99171, '2026-04-12', 6, 0, 22000, 22000, 0, 0, '0', '0', 0, '2', 2, 0, 22000, 22000, 0, 0, '0', '0', 0, '2', 22000, N'P01仕入', 0, 1)")
+            job.Run("mnuJizenShKentouInput", Sub(screen)
+                                                 BMenuJob.Press(screen, 9)
+                                                 salaries = DirectCast(screen.Controls.Find("txtKamikiKyuyoShiharaiGaku3", True).Single(), Jalnorex.Ixvorio.Framework.UI.JalnorexNumericEditor).Value
+                                             End Sub)
+        Finally
+            PMsPage01JobTests.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99171")
+            PMsPage01JobTests.Exec("DELETE FROM M_CmmKomonsakiEigyoSeiseki WHERE JimushoID = '0001' AND NaibuID = 1")
+        End Try
+        Assert.Empty(job.Errors)
+        Assert.Equal(0D, CDec(salaries))
+    End Sub
+
     ''' <summary>03-43: the grid shows its items and periods; an amount typed for the previous period is stored on 確認.</summary>
     <Fact>
     Public Sub PriorPeriodAmountIsSaved()
@@ -85,36 +106,34 @@ Public Class PShKcJobTests
         Assert.Matches(New Regex(" Text ZogenGaku\(" & line & "\): +11,000\r?$", RegexOptions.Multiline), texts.Single())
     End Sub
 
-    ''' <summary>03-34 with 補助明細 出力する on its 出力様式 (F6), after a sale on 511's sub-account 001 (110,000, set up as 01-33
-    ''' stores it) and one on 511 itself (50,000): 売上高's line holds both (160,000) and its 001 line under it, named as the
+    ''' <summary>03-34 with its 出力様式 as seeded (補助明細 設定に従う, the choice its F6 page shows first) and 511 set to output
+    ''' its sub-accounts (出力する, as 01-32 stores it), after a sale on 511's sub-account 001 (110,000, set up as 01-33 stores
+    ''' it) and one on 511 itself (50,000): 売上高's line holds both (160,000) and its 001 line under it, named as the
     ''' sub-account, the one sale.</summary>
     <Fact>
     Public Sub AccountSummaryShowsTheSubAccountUnderItsAccount()
         Dim job As New BMenuJob(Function(f) False)
         Dim texts As String() = Nothing
-        ClientSettings.Run({New Object() {"M_ZaiOutputStyle", "ShKamokuShukeiHojoMeisaiOutputKbn", "1"}},
-            Sub()
-                Try
-                    PMsPage01JobTests.Exec("UPDATE M_ZaiKanjoKamoku SET HojoShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 5")
-                    PMsPage01JobTests.Exec("INSERT INTO M_ZaiHojoKamoku (JimushoID, NaibuID, KamokuNaibuID, HojoCode, HojoNaibuID, HojoName, HyojiName, DeleteKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 5, '001', 1, N'東京', N'東京', 0, 'zai01', '2026-04-01')")
-                    For Each v In {"99334,1,110000,11000", "99335,0,50000,5000"}
-                        Dim x As String() = v.Split(","c)
-                        PMsPage01JobTests.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
-                                               "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
-                                               "VALUES ('0001', 1, " & x(0) & ", 0, '0', " & x(0) & ", '2026-04-10', 2, 0, " & x(2) & ", " & x(2) & ", 0, 0, '0', '0', 0, '2', 5, " & x(1) & ", " & x(2) & ", " & x(2) & ", " & x(3) & ", 0, '1', '5', 10, '1', " & x(2) & ", N'P03売上', 0, 1)")
-                    Next
-                    texts = Printed.Reports("ZaiShKamokuShukeihyoOutputEdit",
-                        Sub() job.Run("mnuShKamokuShukeihyoOutput", Sub(screen)
-                                                                      DirectCast(screen.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
-                                                                      DirectCast(screen.Controls.Find("uclToOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
-                                                                      BMenuJob.Press(screen, 9)
-                                                                  End Sub))
-                Finally
-                    PMsPage01JobTests.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (99334, 99335)")
-                    PMsPage01JobTests.Exec("DELETE FROM M_ZaiHojoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 5")
-                    PMsPage01JobTests.Exec("UPDATE M_ZaiKanjoKamoku SET HojoShiyoKbn = 0 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 5")
-                End Try
-            End Sub)
+        Try
+            PMsPage01JobTests.Exec("UPDATE M_ZaiKanjoKamoku SET HojoShiyoKbn = 1, HojoMeisaiOutputKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 5")
+            PMsPage01JobTests.Exec("INSERT INTO M_ZaiHojoKamoku (JimushoID, NaibuID, KamokuNaibuID, HojoCode, HojoNaibuID, HojoName, HyojiName, DeleteKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 5, '001', 1, N'東京', N'東京', 0, 'zai01', '2026-04-01')")
+            For Each v In {"99334,1,110000,11000", "99335,0,50000,5000"}
+                Dim x As String() = v.Split(","c)
+                PMsPage01JobTests.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
+                                       "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
+                                       "VALUES ('0001', 1, " & x(0) & ", 0, '0', " & x(0) & ", '2026-04-10', 2, 0, " & x(2) & ", " & x(2) & ", 0, 0, '0', '0', 0, '2', 5, " & x(1) & ", " & x(2) & ", " & x(2) & ", " & x(3) & ", 0, '1', '5', 10, '1', " & x(2) & ", N'P03売上', 0, 1)")
+            Next
+            texts = Printed.Reports("ZaiShKamokuShukeihyoOutputEdit",
+                Sub() job.Run("mnuShKamokuShukeihyoOutput", Sub(screen)
+                                                              DirectCast(screen.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                                              DirectCast(screen.Controls.Find("uclToOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                                              BMenuJob.Press(screen, 9)
+                                                          End Sub))
+        Finally
+            PMsPage01JobTests.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (99334, 99335)")
+            PMsPage01JobTests.Exec("DELETE FROM M_ZaiHojoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 5")
+            PMsPage01JobTests.Exec("UPDATE M_ZaiKanjoKamoku SET HojoShiyoKbn = 0, HojoMeisaiOutputKbn = 0 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 5")
+        End Try
         Assert.Empty(job.Errors)
         Dim text As String = texts.Single()
         Dim account As String = Regex.Match(text, " Text KamokuCode\((\d+)\): 511\r?$", RegexOptions.Multiline).Groups(1).Value
