@@ -296,17 +296,18 @@ Public Class frmZaiKb2GyosekiSuii
         Next
         header("YosokuchiKaishiTsukisu") = tsukisu + 1
         d.Header.Tables(0).Rows.Add(header)
-        FillMonths(SonnekiMonths(1, Math.Min(12, tsukisu), kessanShiwake).Select(AddressOf UriageRieki).ToList(), d.HasseiData.Tables(0), "TogetsuTokiKingaku")
-        FillMonths(SonnekiMonths(1, Math.Min(12, tsukisu), kessanShiwake).Select(AddressOf UriageRieki).ToList(), d.RuikeiData.Tables(0), "RuikeiTokiKingaku")
+        Dim gateway As New Jalnorex.Ixvorio.Zai.Fw.UI.ServiceGateway.ZaiFwGokeiKamokuLogicGW()
+        Dim rieki As List(Of String) = {"UriageSoSoneki", "EigyoSonneki", "KeijoSoneki", "TokiJunsoneki"}.SelectMany(Function(id) gateway.GetGokeiKamokuDataByYosoShikibetsuID(Me.UserContext, id).M_ZaiGokeiKamoku.Select(Function(g) g.HyojiName)).ToList()
+        Dim lines As List(Of DataTable) = SonnekiMonths(1, Math.Min(12, tsukisu), kessanShiwake).Select(Function(month) UriageRieki(month, rieki)).ToList()
+        FillMonths(lines, d.HasseiData.Tables(0), "TogetsuTokiKingaku")
+        FillMonths(lines, d.RuikeiData.Tables(0), "RuikeiTokiKingaku")
     End Sub
 
     ''' <summary>
     ''' 業績推移表(075)の五つの項目: 損益の最初の行(売上高)と利益の合計科目(売上総利益・営業損益・経常損益・当期純損益)の行
-    ''' (帳票は五行を読みます。販売費及び一般管理費のような費用の合計の行は入れません)
+    ''' (帳票は五行を読みます。販売費及び一般管理費のような費用の合計の行は入れません)。rieki: 利益の合計科目の表示名
     ''' </summary>
-    Private Function UriageRieki(ByVal month As DataTable) As DataTable
-        Dim gateway As New Jalnorex.Ixvorio.Zai.Fw.UI.ServiceGateway.ZaiFwGokeiKamokuLogicGW()
-        Dim rieki As List(Of String) = {"UriageSoSoneki", "EigyoSonneki", "KeijoSoneki", "TokiJunsoneki"}.SelectMany(Function(id) gateway.GetGokeiKamokuDataByYosoShikibetsuID(Me.UserContext, id).M_ZaiGokeiKamoku.Select(Function(g) g.HyojiName)).ToList()
+    Private Shared Function UriageRieki(ByVal month As DataTable, ByVal rieki As List(Of String)) As DataTable
         Dim result As DataTable = month.Clone()
         For Each row As DataRow In month.Rows
             If result.Rows.Count = 0 OrElse (row("GyoKbn").ToString() <> "0" AndAlso rieki.Contains(row("KamokuName").ToString())) Then result.ImportRow(row)

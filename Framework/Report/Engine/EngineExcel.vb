@@ -89,22 +89,21 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
         ''' 範囲に罫線を引く（position は FwkConst.xlBoxType：外枠、全て、外側の下・左・上。color は Excelの色番号、負は自動）
         ''' </summary>
         Public Sub LineSetting(ByVal address As String, ByVal position As Integer, ByVal style As Integer, ByVal color As Integer)
-            Dim boxes As ExcelCreator.xlBoxPlace() = {ExcelCreator.xlBoxPlace.Box, ExcelCreator.xlBoxPlace.Ltc, ExcelCreator.xlBoxPlace.Bottom, ExcelCreator.xlBoxPlace.Left, ExcelCreator.xlBoxPlace.Top}
-            If position < 0 OrElse position >= boxes.Length Then
-                m_XlsCreator.Cell(address)
-                Return
-            End If
-            m_XlsCreator.Cell(address).Attr.Box(boxes(position), CType(style, ExcelCreator.xlBorderStyle), CType(Math.Max(color, 0), ExcelCreator.xlColor))
+            RuleLines(address, {ExcelCreator.xlBoxPlace.Box, ExcelCreator.xlBoxPlace.Ltc, ExcelCreator.xlBoxPlace.Bottom, ExcelCreator.xlBoxPlace.Left, ExcelCreator.xlBoxPlace.Top}, position, style, color)
         End Sub
 
         ''' <summary>範囲の一辺（上・下・左・右）または内側（横・縦）に罫線を引く（color は Excelの色番号、負は自動）</summary>
         Public Sub LineSetting(ByVal address As String, ByVal position As FwkConst.LinePosition, ByVal style As Integer, ByVal color As Integer)
-            Dim lines As ExcelCreator.xlBoxPlace() = {ExcelCreator.xlBoxPlace.Top, ExcelCreator.xlBoxPlace.Bottom, ExcelCreator.xlBoxPlace.Left, ExcelCreator.xlBoxPlace.Right, ExcelCreator.xlBoxPlace.InsideH, ExcelCreator.xlBoxPlace.InsideV}
-            If position < 0 OrElse position >= lines.Length Then
+            RuleLines(address, {ExcelCreator.xlBoxPlace.Top, ExcelCreator.xlBoxPlace.Bottom, ExcelCreator.xlBoxPlace.Left, ExcelCreator.xlBoxPlace.Right, ExcelCreator.xlBoxPlace.InsideH, ExcelCreator.xlBoxPlace.InsideV}, position, style, color)
+        End Sub
+
+        ''' <summary>places(position) の罫線を引く（places にない position は範囲の確認のみ）</summary>
+        Private Sub RuleLines(ByVal address As String, ByVal places As ExcelCreator.xlBoxPlace(), ByVal position As Integer, ByVal style As Integer, ByVal color As Integer)
+            If position < 0 OrElse position >= places.Length Then
                 m_XlsCreator.Cell(address)
                 Return
             End If
-            m_XlsCreator.Cell(address).Attr.Box(lines(position), CType(style, ExcelCreator.xlBorderStyle), CType(Math.Max(color, 0), ExcelCreator.xlColor))
+            m_XlsCreator.Cell(address).Attr.Box(places(position), CType(style, ExcelCreator.xlBorderStyle), CType(Math.Max(color, 0), ExcelCreator.xlColor))
         End Sub
 
         ''' <summary>範囲の背景色（Excelの色番号）</summary>
