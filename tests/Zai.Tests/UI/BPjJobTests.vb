@@ -62,29 +62,36 @@ Public Class BPjJobTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The balance job (frmZaiPjZandakaInput): the project's code typed, the opening balance typed into 811's 残高 under
+    ''' the month sheet's headings shows under 期首残高 of the consecutive-months sheet (連月入力) and is stored as the
+    ''' screen closes.
+    ''' </summary>
     <Fact>
     Public Sub ZandakaInputStoresTheTypedOpeningBalanceOfTheProject()
-        Dim listed As String = Nothing
+        Dim tsukiShown As String = Nothing
+        Dim rengetsuShown As String = Nothing
         Dim job As New BMenuJob(Function(f) False)
+        Dim seen = Function(grid As Control) String.Join("|", BMenuJob.GridView(grid).Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible AndAlso c.Width > 2).Select(Function(c) c.HeaderText & "=" & Convert.ToString(BMenuJob.GridView(grid)(c.Index, 0).FormattedValue)))
         WithProject(False, Sub()
                                job.Run("mnuPjZandakaInput", Sub(screen)
                                                                 Dim code As Control = Find(Of Control)(screen, "uclProjectCode").Controls.Find("txtBumonCode", True).Single()
                                                                 code.Text = "B62"
                                                                 Validated(code)
-                                                                ' The month the figures are for (経過月): April, the first month of the period.
-                                                                Dim month = Find(Of ZaiFwTsukiAppointTextEditor)(screen, "uclKeikaTsuki")
-                                                                month.Value = 4
-                                                                Validated(month.Controls.Find("txtTsukiAppoint", True).Single())
+                                                                ' 811's 残高 clicked and the opening balance typed there
                                                                 Dim sheet = Find(Of JalnorexSheetEx)(screen, "shtProjectKamokuZandakaTsuki")
-                                                                If sheet.MaxRows > 0 Then
-                                                                    listed = sheet(0, 0).Text
-                                                                    sheet(4, 0).Value = 70000D
-                                                                End If
+                                                                BMenuJob.Click(sheet, 4, 0)
+                                                                PMsPage01JobTests.TypeInto(sheet, 0, 4, "70000")
+                                                                tsukiShown = seen(sheet)
+                                                                Find(Of RadioButton)(screen, "optInputStyle1").Checked = True
+                                                                Application.DoEvents()
+                                                                rengetsuShown = seen(Find(Of JalnorexSheetEx)(screen, "shtProjectKamokuZandakaRengetsu"))
                                                                 screen.Close()
                                                                 Application.DoEvents()
                                                             End Sub, behindCheck:=True)
                                Assert.Empty(job.Errors)
-                               Assert.Equal("811", listed)
+                               Assert.Equal("コード=811|科目=材料仕入高|借方=|貸方=|残高=70000", tsukiShown)
+                               Assert.Equal("コード=811|科目=材料仕入高|期首残高=70000|4月=70000|5月=70000|6月=70000|7月=70000|8月=70000|9月=70000|10月=70000|11月=70000|12月=70000|1月=70000|2月=70000|3月=70000|決算月=70000", rengetsuShown)
                                ' Account 25 (811), current period, month 0 (the opening row), on the debit side of a debit account.
                                Assert.Equal("25 1 0 70000 0", Db.Scalar("SELECT CAST(KamokuNaibuID AS nvarchar(9)) + ' ' + KiKbn + ' ' + CAST(Tsukisu AS nvarchar(9)) + ' ' + CAST(CAST(KarikataHasseiGaku AS int) AS nvarchar(20)) + ' ' + CAST(CAST(KashikataHasseiGaku AS int) AS nvarchar(20)) FROM M_ZaiProjectKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID))
                            End Sub)
