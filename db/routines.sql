@@ -1228,8 +1228,10 @@ GO
 -- KamokuKbn '1', summing the accounts that total into it as UF_ZaiFwGetGokeiKamokuZandakaInfo does). Each month holds
 -- the journal lines of the project's department (UF_ZaiFwGetShiwakeTsukiMeisai; settlement vouchers only when
 -- @KessanShiwake is 1) and, when @HaifuFlg is 1, the allocated amounts of M_ZaiProjectHaifuHassei (HaifuHasseiGaku,
--- HaifuRuikeiGaku summed from month 1). The balances start from 0 (KishuZandaka, HaifuKishuZandaka): no table gives a
--- project's opening balance. @KansetsuhiMeisaiFlg is taken and not used.
+-- HaifuRuikeiGaku summed from month 1). The balances start from the project's opening balance (KishuZandaka): the month-0
+-- row of M_ZaiProjectKamokuZandaka of the year KiKbn that 062 frmZaiPjZandakaInput stores (its debit - credit for a debit
+-- account, credit - debit for a credit account, by the total account's side for a total); the allocations from 0
+-- (HaifuKishuZandaka: no table gives allocations before month 1). @KansetsuhiMeisaiFlg is taken and not used.
 CREATE FUNCTION UF_ZaiPjGetGokeiZandakaInfo (@JimushoID nvarchar(20), @NaibuID int, @KiKbn int, @GokeiKamokuKbn bit,
     @KessanShiwake bit, @HaifuFlg bit, @KansetsuhiMeisaiFlg bit, @FromBumonCode nvarchar(20), @ToBumonCode nvarchar(20))
 RETURNS TABLE
@@ -1245,8 +1247,9 @@ RETURN (
           JOIN M_ZaiGokeiKamoku AS C ON C.JimushoID = @JimushoID AND C.NaibuID = @NaibuID AND C.ShukeisakiNaibuID = T.ChildNaibuID
                                     AND C.GokeiNaibuID <> C.ShukeisakiNaibuID
     ),
-    Kamoku (BumonNaibuID, BumonCode, BumonName, KamokuNaibuID, ShukeisakiNaibuID, Sign, Kari1, Kashi1, Haifu1, Kari2, Kashi2, Haifu2, Kari3, Kashi3, Haifu3, Kari4, Kashi4, Haifu4, Kari5, Kashi5, Haifu5, Kari6, Kashi6, Haifu6, Kari7, Kashi7, Haifu7, Kari8, Kashi8, Haifu8, Kari9, Kashi9, Haifu9, Kari10, Kashi10, Haifu10, Kari11, Kashi11, Haifu11, Kari12, Kashi12, Haifu12, Kari13, Kashi13, Haifu13) AS (
+    Kamoku (BumonNaibuID, BumonCode, BumonName, KamokuNaibuID, ShukeisakiNaibuID, Sign, KishuKari, KishuKashi, Kari1, Kashi1, Haifu1, Kari2, Kashi2, Haifu2, Kari3, Kashi3, Haifu3, Kari4, Kashi4, Haifu4, Kari5, Kashi5, Haifu5, Kari6, Kashi6, Haifu6, Kari7, Kashi7, Haifu7, Kari8, Kashi8, Haifu8, Kari9, Kashi9, Haifu9, Kari10, Kashi10, Haifu10, Kari11, Kashi11, Haifu11, Kari12, Kashi12, Haifu12, Kari13, Kashi13, Haifu13) AS (
         SELECT P.BumonNaibuID, P.BumonCode, P.BumonName, K.KamokuNaibuID, K.ShukeisakiNaibuID, CASE WHEN K.KariKashiKbn = '1' THEN -1 ELSE 1 END,
+               ISNULL(SUM(CASE WHEN L.Tsukisu = 0 THEN L.Kari END), 0) AS KishuKari, ISNULL(SUM(CASE WHEN L.Tsukisu = 0 THEN L.Kashi END), 0) AS KishuKashi,
                ISNULL(SUM(CASE WHEN L.Tsukisu = 1 AND (CAST(@KessanShiwake AS int) = 1 OR L.KessanNashi = 1) THEN L.Kari END), 0) AS Kari1,
                ISNULL(SUM(CASE WHEN L.Tsukisu = 1 AND (CAST(@KessanShiwake AS int) = 1 OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS Kashi1,
                ISNULL(SUM(CASE WHEN L.Tsukisu = 1 AND CAST(@HaifuFlg AS int) = 1 THEN L.Haifu END), 0) AS Haifu1,
@@ -1296,7 +1299,11 @@ RETURN (
                          UNION ALL
                          SELECT H.KamokuNaibuID, H.BumonNaibuID, H.Tsukisu, 1, 0, 0, ISNULL(H.HaifuHasseiGaku, 0)
                            FROM M_ZaiProjectHaifuHassei AS H
-                          WHERE H.JimushoID = @JimushoID AND H.NaibuID = @NaibuID AND H.KiKbn = CAST(@KiKbn AS int)) AS L ON L.BumonNaibuID = P.BumonNaibuID AND L.KamokuNaibuID = K.KamokuNaibuID
+                          WHERE H.JimushoID = @JimushoID AND H.NaibuID = @NaibuID AND H.KiKbn = CAST(@KiKbn AS int)
+                         UNION ALL
+                         SELECT Z.KamokuNaibuID, Z.BumonNaibuID, 0, 1, ISNULL(Z.KarikataHasseiGaku, 0), ISNULL(Z.KashikataHasseiGaku, 0), 0
+                           FROM M_ZaiProjectKamokuZandaka AS Z
+                          WHERE Z.JimushoID = @JimushoID AND Z.NaibuID = @NaibuID AND Z.KiKbn = CAST(@KiKbn AS nvarchar(2)) AND Z.Tsukisu = 0) AS L ON L.BumonNaibuID = P.BumonNaibuID AND L.KamokuNaibuID = K.KamokuNaibuID
          WHERE K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID AND K.ProjectShiyoKbn = 1
          GROUP BY P.BumonNaibuID, P.BumonCode, P.BumonName, K.KamokuNaibuID, K.ShukeisakiNaibuID, K.KariKashiKbn
     )
@@ -1384,12 +1391,13 @@ RETURN (
            CAST(NULL AS varbinary(8)) AS RowVersion, CAST(NULL AS nvarchar(20)) AS LastUpdateUserID, CAST(NULL AS datetime) AS LastUpdateTime
       FROM (SELECT A0.BumonNaibuID, A0.BumonCode, A0.BumonName, '0' AS KamokuKbn, K.KamokuNaibuID AS GokeiNaibuID, K.KamokuCode AS GokeiCode,
                    K.KamokuCodeChar AS GokeiCodeChar, K.HyojiName AS GokeiHyojiName, K.YosoKbn, K.KariKashiKbn, K.TotalHyoKbn AS HyoKbn,
-                   K.TotalLevelKbn AS LevelKbn, K.TotalSeifuKbn AS SeifuKbn, K.ShukeisakiNaibuID, A0.Sign, 0 AS KishuZandaka, A0.Kari1, A0.Kashi1, A0.Haifu1, A0.Kari2, A0.Kashi2, A0.Haifu2, A0.Kari3, A0.Kashi3, A0.Haifu3, A0.Kari4, A0.Kashi4, A0.Haifu4, A0.Kari5, A0.Kashi5, A0.Haifu5, A0.Kari6, A0.Kashi6, A0.Haifu6, A0.Kari7, A0.Kashi7, A0.Haifu7, A0.Kari8, A0.Kashi8, A0.Haifu8, A0.Kari9, A0.Kashi9, A0.Haifu9, A0.Kari10, A0.Kashi10, A0.Haifu10, A0.Kari11, A0.Kashi11, A0.Haifu11, A0.Kari12, A0.Kashi12, A0.Haifu12, A0.Kari13, A0.Kashi13, A0.Haifu13
+                   K.TotalLevelKbn AS LevelKbn, K.TotalSeifuKbn AS SeifuKbn, K.ShukeisakiNaibuID, A0.Sign, A0.Sign * (A0.KishuKari - A0.KishuKashi) AS KishuZandaka, A0.Kari1, A0.Kashi1, A0.Haifu1, A0.Kari2, A0.Kashi2, A0.Haifu2, A0.Kari3, A0.Kashi3, A0.Haifu3, A0.Kari4, A0.Kashi4, A0.Haifu4, A0.Kari5, A0.Kashi5, A0.Haifu5, A0.Kari6, A0.Kashi6, A0.Haifu6, A0.Kari7, A0.Kashi7, A0.Haifu7, A0.Kari8, A0.Kashi8, A0.Haifu8, A0.Kari9, A0.Kashi9, A0.Haifu9, A0.Kari10, A0.Kashi10, A0.Haifu10, A0.Kari11, A0.Kashi11, A0.Haifu11, A0.Kari12, A0.Kashi12, A0.Haifu12, A0.Kari13, A0.Kashi13, A0.Haifu13
               FROM Kamoku AS A0
               JOIN M_ZaiKanjoKamoku AS K ON K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID AND K.KamokuNaibuID = A0.KamokuNaibuID
             UNION ALL
             SELECT P.BumonNaibuID, P.BumonCode, P.BumonName, '1', G.GokeiNaibuID, G.GokeiCode, G.GokeiCodeChar, G.HyojiName, G.YosoKbn,
-                   G.KariKashiKbn, G.HyoKbn, G.LevelKbn, G.SeifuKbn, G.ShukeisakiNaibuID, CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END, 0,
+                   G.KariKashiKbn, G.HyoKbn, G.LevelKbn, G.SeifuKbn, G.ShukeisakiNaibuID, CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END,
+                   CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END * (ISNULL(SUM(A0.KishuKari), 0) - ISNULL(SUM(A0.KishuKashi), 0)),
                    ISNULL(SUM(A0.Kari1), 0) AS Kari1, ISNULL(SUM(A0.Kashi1), 0) AS Kashi1, ISNULL(SUM(A0.Haifu1), 0) AS Haifu1,
                    ISNULL(SUM(A0.Kari2), 0) AS Kari2, ISNULL(SUM(A0.Kashi2), 0) AS Kashi2, ISNULL(SUM(A0.Haifu2), 0) AS Haifu2,
                    ISNULL(SUM(A0.Kari3), 0) AS Kari3, ISNULL(SUM(A0.Kashi3), 0) AS Kashi3, ISNULL(SUM(A0.Haifu3), 0) AS Haifu3,

@@ -64,13 +64,14 @@ Public Class BPjJobTests
 
     ''' <summary>
     ''' The balance job (frmZaiPjZandakaInput): the project's code typed, the opening balance typed into 811's 残高 under
-    ''' the month sheet's headings shows under 期首残高 of the consecutive-months sheet (連月入力) and is stored as the
-    ''' screen closes.
+    ''' the month sheet's headings shows under 期首残高 of the consecutive-months sheet (連月入力), is stored as the
+    ''' screen closes and shows again when the project is opened again.
     ''' </summary>
     <Fact>
     Public Sub ZandakaInputStoresTheTypedOpeningBalanceOfTheProject()
         Dim tsukiShown As String = Nothing
         Dim rengetsuShown As String = Nothing
+        Dim reopenedShown As String = Nothing
         Dim job As New BMenuJob(Function(f) False)
         Dim seen = Function(grid As Control) String.Join("|", BMenuJob.GridView(grid).Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible AndAlso c.Width > 2).Select(Function(c) c.HeaderText & "=" & Convert.ToString(BMenuJob.GridView(grid)(c.Index, 0).FormattedValue)))
         WithProject(False, Sub()
@@ -94,6 +95,15 @@ Public Class BPjJobTests
                                Assert.Equal("コード=811|科目=材料仕入高|期首残高=70000|4月=70000|5月=70000|6月=70000|7月=70000|8月=70000|9月=70000|10月=70000|11月=70000|12月=70000|1月=70000|2月=70000|3月=70000|決算月=70000", rengetsuShown)
                                ' Account 25 (811), current period, month 0 (the opening row), on the debit side of a debit account.
                                Assert.Equal("25 1 0 70000 0", Db.Scalar("SELECT CAST(KamokuNaibuID AS nvarchar(9)) + ' ' + KiKbn + ' ' + CAST(Tsukisu AS nvarchar(9)) + ' ' + CAST(CAST(KarikataHasseiGaku AS int) AS nvarchar(20)) + ' ' + CAST(CAST(KashikataHasseiGaku AS int) AS nvarchar(20)) FROM M_ZaiProjectKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID))
+                               ' The project opened again: the stored opening balance under 残高
+                               job.Run("mnuPjZandakaInput", Sub(screen)
+                                                                Dim code As Control = Find(Of Control)(screen, "uclProjectCode").Controls.Find("txtBumonCode", True).Single()
+                                                                code.Text = "B62"
+                                                                Validated(code)
+                                                                reopenedShown = seen(Find(Of JalnorexSheetEx)(screen, "shtProjectKamokuZandakaTsuki"))
+                                                            End Sub, behindCheck:=True)
+                               Assert.Empty(job.Errors)
+                               Assert.Equal("コード=811|科目=材料仕入高|借方=|貸方=|残高=70000", reopenedShown)
                            End Sub)
     End Sub
 
