@@ -3423,7 +3423,8 @@ GO
 -- the account (sub-account then 0 unless one is given), sub-account, department, tax category and rate; the voucher's amount
 -- (where it equals @BeforeKingaku, when given), its text (@BeforeTekiyo replaced by @AfterTekiyo wherever it stands, or
 -- set to @AfterTekiyo), its day of the month (where it equals @BeforeHi, when given) and its settlement kind take their
--- @After values. @Mode 1 only shows the result: the vouchers as they would be, in the columns of C_ZaiTannitsuInfo; @Mode 0
+-- @After values. @Mode 1 only shows the result: the vouchers as they would be, in the columns of C_ZaiTannitsuInfo (numbered
+-- 1 to N in their order by TanitsuUIKanriID, by which the preview pages them, with the accounts' and sub-accounts' names); @Mode 0
 -- also writes them (LastUpdateUserID @UpdateUserID), with the client's exemption IsMenzei (as UP_ZaiFw2DenpyoSearch gives it)
 -- and ErrCode 0 that the preview (frmZaiSpIkkatsuChikanList) reads beside them (no voucher check is made here). @KiKbn, @FromTsuki, @ToTsuki, @BeforeTsuki, @AfterTsuki are taken
 -- and not used: the screen has chosen the vouchers, and a move to another month is left to it.
@@ -3517,7 +3518,8 @@ IF @Mode = 0
          WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID AND D.DeleteKbn = 0
            AND CAST(D.SerialNumber AS nvarchar(20)) IN (SELECT S.Item FROM UF_FwkSplitText(@SerialNumber) AS S)) AS A
      WHERE M_ZaiShiwakeDenpyo.JimushoID = A.JimushoID AND M_ZaiShiwakeDenpyo.NaibuID = A.NaibuID AND M_ZaiShiwakeDenpyo.SerialNumber = A.SerialNumber;
-SELECT A.JimushoID, A.NaibuID, A.SerialNumber, A.DeleteKbn, A.KessanKbn, A.NaibuTorihikiKbn, A.InputSortNumber, A.DenpyoNumber, A.DenpyoDate, YEAR(A.DenpyoDate) AS DenpyoYear, MONTH(A.DenpyoDate) AS DenpyoMonth, DAY(A.DenpyoDate) AS DenpyoDay, A.KariKamokuNaibuID, A.KariHojoNaibuID, A.KariBumonNaibuID, KariK.KamokuCode AS KariKamokuCode, KariH.HojoCode AS KariHojoCode, KariB.BumonCode AS KariBumonCode, A.KariKingaku, A.KariInputKbn, A.KariZeiritsuKbn, A.KariKazeiKbn, A.KariSeikyuKbn, A.KashiKamokuNaibuID, A.KashiHojoNaibuID, A.KashiBumonNaibuID, KashiK.KamokuCode AS KashiKamokuCode, KashiH.HojoCode AS KashiHojoCode, KashiB.BumonCode AS KashiBumonCode, A.KashiKingaku, A.KashiInputKbn, A.KashiZeiritsuKbn, A.KashiKazeiKbn, A.KashiSeikyuKbn, A.Kingaku, A.Tekiyo, A.KakuninMarkNaibuID, A.InputStyleKbn, A.ModeKbn, A.TokureiName, A.IsZeigakuOverWrite, A.IsZeigakuDenpyoOmit,
+SELECT ROW_NUMBER() OVER (ORDER BY A.DenpyoDate, A.InputSortNumber, A.SerialNumber) AS TanitsuUIKanriID, A.JimushoID, A.NaibuID, A.SerialNumber, A.DeleteKbn, A.KessanKbn, A.NaibuTorihikiKbn, A.InputSortNumber, A.DenpyoNumber, A.DenpyoDate, YEAR(A.DenpyoDate) AS DenpyoYear, MONTH(A.DenpyoDate) AS DenpyoMonth, DAY(A.DenpyoDate) AS DenpyoDay, A.KariKamokuNaibuID, A.KariHojoNaibuID, A.KariBumonNaibuID, KariK.KamokuCode AS KariKamokuCode, KariH.HojoCode AS KariHojoCode, KariB.BumonCode AS KariBumonCode,
+       KariK.KamokuName AS KariKamokuName, KariH.HojoName AS KariHojoName, KashiK.KamokuName AS KashiKamokuName, KashiH.HojoName AS KashiHojoName, A.KariKingaku, A.KariInputKbn, A.KariZeiritsuKbn, A.KariKazeiKbn, A.KariSeikyuKbn, A.KashiKamokuNaibuID, A.KashiHojoNaibuID, A.KashiBumonNaibuID, KashiK.KamokuCode AS KashiKamokuCode, KashiH.HojoCode AS KashiHojoCode, KashiB.BumonCode AS KashiBumonCode, A.KashiKingaku, A.KashiInputKbn, A.KashiZeiritsuKbn, A.KashiKazeiKbn, A.KashiSeikyuKbn, A.Kingaku, A.Tekiyo, A.KakuninMarkNaibuID, A.InputStyleKbn, A.ModeKbn, A.TokureiName, A.IsZeigakuOverWrite, A.IsZeigakuDenpyoOmit,
        CAST(CASE WHEN KI.KazeiKbn = '0' AND ISNULL(BI.MenzeiShohizeiCalcKbn, 0) = 0 THEN 1 ELSE 0 END AS bit) AS IsMenzei, 0 AS ErrCode
   FROM (SELECT D.JimushoID,
                D.NaibuID,

@@ -94,6 +94,65 @@ Public Class BSpShiwakeListJobTests
     End Sub
 
     ''' <summary>
+    ''' 13-33's F7 一括置換 preview (frmZaiSpIkkatsuChikanList) over two April vouchers, 摘要 GENKIN to CASH and 置換確認: it
+    ''' lists both under headings in words, each ticked (■) with its month, day, debit account, amount and replaced text;
+    ''' a click on the second's tick leaves it out (□), and 置換 with Yes replaces the first alone.
+    ''' </summary>
+    <Fact>
+    Public Sub ThePreviewListsTheVouchersAndAnUntickedOneIsNotReplaced()
+        Dim headings As String = Nothing, shown As New List(Of String)()
+        Dim job As New BMenuJob(Function(f)
+                                    Select Case f.Name
+                                        Case "frmZaiSpTsukiShitei"
+                                            DirectCast(f.Controls.Find("uclFromDenpyoMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                            DirectCast(f.Controls.Find("uclToDenpyoMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                            DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
+                                        Case "frmZaiSpIkkatsuChikan"
+                                            f.Controls.Find("txtFromTekiyo", True).Single().Text = "GENKIN"
+                                            f.Controls.Find("txtToTekiyo", True).Single().Text = "CASH"
+                                            DirectCast(f.Controls.Find("btnChikan", True).Single(), Button).PerformClick()
+                                        Case "frmZaiSpIkkatsuChikanList"
+                                            Dim grid As Control = f.Controls.Find("dgdShiwakeDenpyo", True).Single()
+                                            Dim view As DataGridView = BMenuJob.GridView(grid)
+                                            headings = String.Join(" ", view.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Take(5).Select(Function(c) c.HeaderText))
+                                            Dim voucher = Function(row As Integer) String.Join("|", {0, 2, 3, 4, 16, 17}.Select(Function(c) CStr(view(c, row).FormattedValue)))
+                                            shown.Add(voucher(0))
+                                            shown.Add(voucher(3))
+                                            BMenuJob.Click(grid, 0, 3)
+                                            shown.Add(voucher(3))
+                                            DirectCast(f.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                        Case Else
+                                            Return BMenuJob.Yes(f)
+                                    End Select
+                                    Return True
+                                End Function)
+        Dim kept As New List(Of String)()
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                For Each v In {New With {.Serial = 99435, .Day = 20, .Kingaku = 5000D, .Tekiyo = "GENKIN uriage"}, New With {.Serial = 99436, .Day = 22, .Kingaku = 3000D, .Tekiyo = "GENKIN shiire"}}
+                    Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku, Tekiyo) VALUES (@p0, @p1, @p2, 0, '0', @p3, 1, @p4, 5, @p4, @p4, @p5)",
+                         "0001", 1, v.Serial, New Date(2026, 4, v.Day), v.Kingaku, v.Tekiyo)
+                Next
+                job.Run("mnuSpShiwakeList", Sub(screen) BMenuJob.Press(screen, 7))
+                Using cmd As New SqlCommand("SELECT Tekiyo FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (99435, 99436) ORDER BY SerialNumber", con)
+                    Using reader As SqlDataReader = cmd.ExecuteReader()
+                        While reader.Read()
+                            kept.Add(CStr(reader(0)))
+                        End While
+                    End Using
+                End Using
+            Finally
+                Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = @p0 AND NaibuID = @p1 AND SerialNumber IN (@p2, @p3)", "0001", 1, 99435, 99436)
+            End Try
+        End Using
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("選択 伝票番号 月 日 借方科目", headings)
+        Assert.Equal({"■|4|20|111|5,000|CASH uriage", "■|4|22|111|3,000|CASH shiire", "□|4|22|111|3,000|CASH shiire"}, shown)
+        Assert.Equal({"CASH uriage", "GENKIN shiire"}, kept)
+    End Sub
+
+    ''' <summary>
     ''' 13-33's month dialog answered with 6月 to 4月 and its OK: the range is refused with its message, once, and the
     ''' dialog stays for the months to be typed again (the screen sets its DialogResult back to None; the OK button's
     ''' result had closed it already, before its Click handler ran).
