@@ -67,4 +67,41 @@ Public Class BSpShiwakeDataImportJobTests
         Assert.Equal(New Object() {New Date(2026, 4, 21), 1, 5, 7777D, False}, voucher)
     End Sub
 
+    ''' <summary>
+    ''' 13-55 with a file whose line dates 2026/04/31: the import refuses it and its error list (frmZaiSpShiwakeDataErrorList)
+    ''' shows the line under headings in words, the reason under エラー内容 and each value under its own heading.
+    ''' </summary>
+    <Fact>
+    Public Sub AFileLineWithAWrongDateIsListedUnderItsHeadings()
+        Dim csv As String = Path.Combine(Path.GetTempPath(), "bimport" & Guid.NewGuid().ToString("N") & ".csv")
+        File.WriteAllText(csv, "削除フラグ,年月日,借方勘定科目コード,貸方勘定科目コード,金額,摘要" & vbCrLf &
+                               ",20260431,111,511,7777,B import wrong date" & vbCrLf, Text.Encoding.GetEncoding("shift_jis"))
+        Dim headings As String = Nothing, shown As String = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiSpImportDataShitei" Then Return False
+                                    f.Controls.Find("txtImportDataShiteiPath", True).Single().Text = csv
+                                    DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
+                                    Return True
+                                End Function)
+        Try
+            job.Run("mnuSpShiwakeDataImport", Sub(screen)
+                                                  Dim list As Form = Application.OpenForms.Cast(Of Form)().Single(Function(f) f.Name = "frmZaiSpShiwakeDataErrorList")
+                                                  Dim view As DataGridView = BMenuJob.GridView(list.Controls.Find("dgdShiwakeErrorList", True).Single())
+                                                  headings = String.Join(" ", view.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText))
+                                                  shown = String.Join("|", {0, 3, 4, 5, 7, 8, 10}.Select(Function(c) CStr(view(c, 0).FormattedValue)))
+                                                  BMenuJob.Press(list, 12)
+                                                  ' The import screen the list replaced stays open, hidden, with its client lock: it is the list's
+                                                  ' parent, which the list's close keeps (CloseAt keeps a screen's parents). Closed here for the next job.
+                                                  For Each hidden As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Name = "frmZaiSpShiwakeDataImport").ToArray()
+                                                      hidden.Close()
+                                                  Next
+                                              End Sub)
+        Finally
+            File.Delete(csv)
+        End Try
+        Assert.Empty(job.Errors)
+        Assert.Equal("エラー内容 行番号 伝票No. 年月日 借方科目 科目名・補助名 消費税区分等 貸方科目 科目名・補助名 消費税区分等 金額", headings)
+        Assert.Equal("日付が正しくありません。|20260431|111|現金|511|売上高|7777", shown)
+    End Sub
+
 End Class
