@@ -1347,6 +1347,7 @@ INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUs
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_con_ShTsumiageFutekiyo', N'', N'積上げ計算を適用しません。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_err_ShNenIkkatsuWirimodoshiTsumiage', N'', N'年一括の割戻しと積上げは同時に選べません。', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_inf_ShNiwaritokurei', N'', N'2割特例を適用できます。', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Exclusion_Err_Komonsaki', N'', N'この顧問先は他で使用中です。', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Kkt_Err_NotFoundClient', N'', N'指定した顧問先が見つかりません。', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Shz_Con_DataUpdate', N'', N'前期の消費税情報を引用して内容を更新します。よろしいですか？', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Shz_Err_NotFoundKisu', N'', N'今期の期数が登録されていません。', N'zai01', N'2026-04-01');

@@ -248,24 +248,18 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         End Sub
 
         ''' <summary>
-        ''' 指定の画面とその親画面、および名前の一覧にある画面を残して、開いている他の画面を閉じます。
+        ''' 指定の画面と名前の一覧にある画面(およびメニュー)を残して、開いている他の画面を閉じます。
+        ''' 一覧にない親画面も閉じます(呼び出し元は残す画面の名前を一覧で渡し、戻るだけの閉じ方では呼びません)。
         ''' </summary>
         ''' <param name="form">基準の画面</param>
         ''' <param name="keepNames">閉じない画面の名前(画面ID)</param>
         ''' <param name="closeSelf">基準の画面も閉じる場合 True</param>
         Public Sub CloseAt(ByVal form As Form, ByVal keepNames As IEnumerable(Of String), ByVal closeSelf As Boolean)
             Dim keep As New HashSet(Of String)(If(keepNames, Enumerable.Empty(Of String)()), StringComparer.OrdinalIgnoreCase)
-            Dim ancestors As New HashSet(Of Form)()
-            Dim n As FormNode = FindNode(form)
-            If n IsNot Nothing Then n = n.Parent
-            While n IsNot Nothing
-                ancestors.Add(n.Form)
-                n = n.Parent
-            End While
             For Each node As FormNode In m_Nodes.ToArray().Reverse()
                 Dim f As FormBase = node.Form
                 If f Is Nothing OrElse f.IsDisposed Then Continue For
-                If node Is m_RootNode OrElse ancestors.Contains(f) Then Continue For
+                If node Is m_RootNode Then Continue For
                 If keep.Contains(f.Name) OrElse keep.Contains(f.FormID) Then Continue For
                 If f Is form AndAlso Not closeSelf Then Continue For
                 f.Close()

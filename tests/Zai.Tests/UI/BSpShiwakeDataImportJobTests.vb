@@ -69,14 +69,15 @@ Public Class BSpShiwakeDataImportJobTests
 
     ''' <summary>
     ''' 13-55 with a file whose line dates 2026/04/31: the import refuses it and its error list (frmZaiSpShiwakeDataErrorList)
-    ''' shows the line under headings in words, the reason under エラー内容 and each value under its own heading.
+    ''' shows the line under headings in words, the reason under エラー内容 and each value under its own heading; after its
+    ''' 終了 (F12), 13-55 opens again from the menu and, given the file again, lists the line again.
     ''' </summary>
     <Fact>
     Public Sub AFileLineWithAWrongDateIsListedUnderItsHeadings()
         Dim csv As String = Path.Combine(Path.GetTempPath(), "bimport" & Guid.NewGuid().ToString("N") & ".csv")
         File.WriteAllText(csv, "削除フラグ,年月日,借方勘定科目コード,貸方勘定科目コード,金額,摘要" & vbCrLf &
                                ",20260431,111,511,7777,B import wrong date" & vbCrLf, Text.Encoding.GetEncoding("shift_jis"))
-        Dim headings As String = Nothing, shown As String = Nothing
+        Dim headings As String = Nothing, shown As String = Nothing, reopened As String = Nothing
         Dim job As New BMenuJob(Function(f)
                                     If f.Name <> "frmZaiSpImportDataShitei" Then Return False
                                     f.Controls.Find("txtImportDataShiteiPath", True).Single().Text = csv
@@ -90,11 +91,9 @@ Public Class BSpShiwakeDataImportJobTests
                                                   headings = String.Join(" ", view.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText))
                                                   shown = String.Join("|", {0, 3, 4, 5, 7, 8, 10}.Select(Function(c) CStr(view(c, 0).FormattedValue)))
                                                   BMenuJob.Press(list, 12)
-                                                  ' The import screen the list replaced stays open, hidden, with its client lock: it is the list's
-                                                  ' parent, which the list's close keeps (CloseAt keeps a screen's parents). Closed here for the next job.
-                                                  For Each hidden As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Name = "frmZaiSpShiwakeDataImport").ToArray()
-                                                      hidden.Close()
-                                                  Next
+                                                  Dim again As Form = job.Open("mnuSpShiwakeDataImport")
+                                                  reopened = If(again Is Nothing, "no screen; messages: " & String.Join(" | ", job.Messages),
+                                                                again.Name & ": " & CStr(BMenuJob.GridView(again.Controls.Find("dgdShiwakeErrorList", True).Single())(0, 0).FormattedValue))
                                               End Sub)
         Finally
             File.Delete(csv)
@@ -102,6 +101,7 @@ Public Class BSpShiwakeDataImportJobTests
         Assert.Empty(job.Errors)
         Assert.Equal("エラー内容 行番号 伝票No. 年月日 借方科目 科目名・補助名 消費税区分等 貸方科目 科目名・補助名 消費税区分等 金額", headings)
         Assert.Equal("日付が正しくありません。|20260431|111|現金|511|売上高|7777", shown)
+        Assert.Equal("frmZaiSpShiwakeDataErrorList: 日付が正しくありません。", reopened)
     End Sub
 
 End Class

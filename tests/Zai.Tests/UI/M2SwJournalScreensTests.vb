@@ -135,8 +135,8 @@ Public Class M2SwJournalScreensTests
     ''' <summary>
     ''' 表示 > 元帳: the months 5 to 5 and account 111 confirmed open the ledger with the voucher it holds (4,321 on the
     ''' credit side); its copy to the stacker (behind the VerR07 option, pressed behind it) runs the ledger's own handler;
-    ''' the voucher corrected in the input area (No. 8, 23 May, 売上高, 2,468) is written when the ledger closes and the
-    ''' ledger confirmed again shows it on the debit side.
+    ''' the voucher corrected in the input area (No. 8, 23 May, 売上高, 2,468) is written when the ledger closes (戻る, back to
+    ''' its settings) and the ledger confirmed again shows it on the debit side.
     ''' </summary>
     <Fact>
     Public Sub TheLedgerSavesAVoucherCorrectedInItAndShowsItAgain()
@@ -165,7 +165,7 @@ Public Class M2SwJournalScreensTests
                 Application.DoEvents()
                 Field(Of Button)(ledger, "btnBaseAffirmation").PerformClick()
                 Application.DoEvents()
-                ledger.Close()
+                Field(Of Button)(ledger, "btnBack").PerformClick()
                 Application.DoEvents()
                 Dim again As Form = Confirm(shiji)
                 after = LedgerRow(again)
