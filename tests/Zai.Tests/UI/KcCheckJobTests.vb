@@ -140,7 +140,8 @@ Public Class KcCheckJobTests
     ''' 10-41 仕訳エラーチェック: a pattern as its setting screen stores it (amounts 100,000 to 999,999,999, the rest left as
     ''' the screen clears it), its 実行 clicked in the pattern grid (the cell then shows a tick), 当期 4/1 to 4/30 typed (the end day 30 typed again after a click
     ''' before its digits, which its two-digit box refuses) and F10 開始: the error list shows the
-    ''' April sale of 110,000 under the pattern (voucher number and amount, with its separator), not the 50,000 one, and counts one voucher; its
+    ''' April sale of 110,000 under the pattern (voucher number and amount, with its separator), not the 50,000 one, and counts one voucher
+    ''' (a second pattern, stored ticked, for 1,000,000,000 finds none and says so: 該当データはありません。); its
     ''' credit side's tax words (抜 課税売上 over 10%) under its 課税区分/税率 heading and the account names under 科目名/補助名; its
     ''' F9 output dialog shows its guide text; once it has closed, F12 from the keyboard closes the list and then the check screen.
     ''' </summary>
@@ -151,7 +152,7 @@ Public Class KcCheckJobTests
         Dim closed As String = Nothing
         Dim rows As New List(Of String)()
         Dim taxes As New List(Of String)()
-        Dim nameHeading As String = Nothing
+        Dim nameHeading As String = Nothing, noData As String = Nothing
         Dim guide As String = Nothing
         Dim job As New BMenuJob(Function(f)
                                     If f.Name = "frmZaiKcErrorCheckListOutput" Then guide = f.Controls.Find("JalnorexFixGuide1", True).Single().Controls(0).Text
@@ -169,7 +170,9 @@ Public Class KcCheckJobTests
                                    "InputKariKashiKbn, InputMatchKbn, ZeiritsuKariKashiKbn, ZeiritsuMatchKbn, ZeiritsuKbn, KazeiKariKashiKbn, KazeiMatchKbn, KazeiKbnFrom, KazeiKbnTo, SeikyuKariKashiKbn, SeikyuMatchKbn, SeikyuKbn, " &
                                    "ZeikomiSanmanKbn, KakuninMarkNaibuID, FusenText, NaibuTorihikiKbn, DeleteKbn, SortNumber, TokureiName, LastUpdateUserID, LastUpdateTime) " &
                                    "VALUES ('0001', 1, 1, '0', N'高額', -1, -1, -1, -1, '0', -1, -1, -1, -1, '0', 100000, 999999999, '', '', '', '0', '0', " &
-                                   "'0', '0', '0', '0', '', '0', '0', -1, -1, '0', '0', '', 0, 0, '', '0', '0', '0', '', 'zai01', '2026-04-01')")
+                                   "'0', '0', '0', '0', '', '0', '0', -1, -1, '0', '0', '', 0, 0, '', '0', '0', '0', '', 'zai01', '2026-04-01'), " &
+                                   "('0001', 1, 2, '1', N'超高額', -1, -1, -1, -1, '0', -1, -1, -1, -1, '0', 1000000000, 1000000000, '', '', '', '0', '0', " &
+                                   "'0', '0', '0', '0', '', '0', '0', -1, -1, '0', '0', '', 0, 0, '', '0', '0', '1', '', 'zai01', '2026-04-01')")
             job.Run("mnuKcShiwakeErrorCheckShiji", Sub(screen)
                                                        Dim sheet As Control = screen.Controls.Find("shtSearchPattern", True).Single()
                                                        BMenuJob.Click(sheet, 0, 0)
@@ -192,6 +195,9 @@ Public Class KcCheckJobTests
                                                            rows.Add(grid(r, 0, 0).Text & ":" & grid(r, 9, 0).Text)
                                                            taxes.Add(grid(r, 8, 0).Text & "/" & grid(r, 8, 1).Text)
                                                        Next
+                                                       Dim nothingFound As Control = list.Controls.Find("pnlErrorCheckArea", True).Single().Controls(1)
+                                                       noData = nothingFound.Controls.Find("lblSerchPattern", True).Single().Text & ":" &
+                                                                String.Join("", nothingFound.Controls.Find("dgdNoDataMessage", True).Where(Function(g) g.Visible).Select(Function(g) DirectCast(g, MultiRowSheet)(0, 0, 0).Text))
                                                        Dim heading = DirectCast(list.Controls.Find("dgdHeaderArea", True).Single(), MultiRowSheet)
                                                        nameHeading = heading(0, 4, 0).Text & "/" & heading(0, 4, 1).Text
                                                        BMenuJob.Press(list, 9)
@@ -210,6 +216,7 @@ Public Class KcCheckJobTests
         ' the credit side's tax words (input kind and category; rate) under its heading, and the account name under 科目名
         Assert.Equal("抜 課税売上/10%", String.Join(" ", taxes))
         Assert.Equal("科目名/補助名", nameHeading)
+        Assert.Equal("超高額:該当データはありません。", noData)
         Assert.Equal("仕訳エラーチェックリストを出力します。出力する帳表、出力の種類と、チェック期間・実施ユーザ名・実施日時を出力するかを選んでください。", guide)
         Assert.Equal("list screen", closed)
     End Sub

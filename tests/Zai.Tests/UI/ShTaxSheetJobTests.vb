@@ -101,6 +101,42 @@ Public Class ShTaxSheetJobTests
         Assert.DoesNotMatch(New Regex(" KashiKamokuCode: 511\r?$", RegexOptions.Multiline), text)
     End Sub
 
+    ''' <summary>03-41 税額計算書 for April after a voucher whose debit tax category is none of the client's (50; 4/21, 741
+    ''' 支払手数料 from 131 普通預金, 4,321): F9 first shows the consumption-tax error list, the voucher under the heading over
+    ''' its section (課税区分未登録); its キャンセル goes back.</summary>
+    <Fact>
+    Public Sub TheErrorListShowsTheVoucherUnderItsHeading()
+        Dim heading As String = Nothing, voucher As String = Nothing
+        Dim line = Function(grid As Control) String.Join("|", BMenuJob.GridView(grid).Rows(0).Cells.Cast(Of DataGridViewCell)().Select(Function(c) Convert.ToString(c.FormattedValue)))
+        Dim run As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiShShohizeiErrorList" Then Return False
+                                    heading = line(f.Controls.Find("dgdHeaderArea", True).Single())
+                                    voucher = line(f.Controls.Find("dgdShiwakeErrorList", True).Single())
+                                    DirectCast(f.Controls.Find("btnCancel", True).Single(), Button).PerformClick()
+                                    Return True
+                                End Function)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            J02GtOutputJobTests.Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, InputSortNumber, DenpyoNumber, DenpyoDate, " &
+                                          "KariKamokuNaibuID, KariHojoNaibuID, KariHasseigaku, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
+                                          "KashiKamokuNaibuID, KashiHojoNaibuID, KashiHasseigaku, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuDenpyoOmit) " &
+                                          "VALUES ('0001', 1, 99343, 0, '0', 1, 343, @p0, 7, 0, 4321, '0', '0', 50, '2', 2, 0, 4321, '0', '0', 0, '2', 4321, N'sh error', 0)", New Date(2026, 4, 21))
+            Try
+                run.Run("mnuShZeigakuOutput", Sub(screen)
+                                                  For Each name As String In {"uclFromOutputMonth", "uclToOutputMonth"}
+                                                      J02SwJobTests.TypeInto(screen.Controls.Find(name, True).Single().Controls.Find("txtTsukiAppoint", True).Single(), "4")
+                                                  Next
+                                                  BMenuJob.Press(screen, 9)
+                                              End Sub)
+            Finally
+                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99343")
+            End Try
+        End Using
+        Assert.True(run.Errors.Count = 0, String.Join(Environment.NewLine, run.Errors))
+        Assert.Equal("伝票番号|月|日|借方科目|科目名|借方課税区分|貸方科目|科目名|貸方課税区分|金額|摘要", heading)
+        Assert.Equal("343|4|21|741|支払手数料||131|普通預金||4,321|sh error", voucher)
+    End Sub
+
     Private Shared Function PrintedAfterASaleAndAPurchase(ByVal job As String, ByVal editClass As String) As String
         Dim texts As String() = Nothing
         Dim run As New BMenuJob(Function(f) False)
