@@ -422,7 +422,10 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
         ''' <summary>警告音を鳴らします</summary>
         Public Shared Sub JalnorexBeep()
-            System.Media.SystemSounds.Beep.Play()
+            ' Not SystemSounds: Mono plays them through its own player, which on a machine without a sound device falls back
+            ' to a silent device of chunk size 0 whose playing loop never ends (a thread pool thread at 100 % of a core for
+            ' good, one more at every beep). The console's bell spins nothing.
+            Console.Beep()
         End Sub
 
         ''' <summary>マウスカーソルがコントロールの上にあるか</summary>
