@@ -65,6 +65,68 @@ Public Class CMsHojoKamokuInputTests
     End Sub
 
     ''' <summary>
+    ''' 01-33 with 131's sub-account 001 テスト補助 typed and chosen: F3 (補助一括登録) shows it under its headings, 111 typed into
+    ''' the account list shows 現金, and F10 (開始) copies the sub-account to 111; F2 (補助一覧呼出) with 111 typed lists it as
+    ''' 111-001. Both accounts are put back at the end.
+    ''' </summary>
+    <Fact>
+    Public Sub SubAccountsAreCopiedToTheTypedAccountAndListed()
+        Dim start As Date = Date.Now.AddMinutes(-1)
+        Dim shown As New List(Of String)()
+        Dim stored As List(Of String) = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name = "frmZaiMsHojoIkkatsuInput" Then
+                                        shown.Add(ShownRow(f.Controls.Find("dgdHojoKamoku", True).Single()))
+                                        Dim accounts As JalnorexMultiRowSheetEx = DirectCast(f.Controls.Find("dgdKanjoKamoku", True).Single(), JalnorexMultiRowSheetEx)
+                                        accounts.Focus()
+                                        accounts.ActivePosition = New MPosition(0, 0, 0)
+                                        accounts.EditState = True
+                                        BMenuJob.GridView(accounts).EditingControl.Text = "111"
+                                        accounts.EditState = False
+                                        Application.DoEvents()
+                                        shown.Add(ShownRow(accounts))
+                                        BMenuJob.Press(f, 10)
+                                        Return True
+                                    ElseIf f.Name = "frmZaiMsHojoList" Then
+                                        Dim code As Control = f.Controls.Find("uclKamokuCode", True).Single()
+                                        code.Text = "111"
+                                        PMsPage01JobTests.Validated(code)
+                                        shown.Add(ShownRow(f.Controls.Find("dgdHojoKamoku", True).Single()))
+                                        Return False
+                                    End If
+                                    Return False
+                                End Function)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                job.Run("mnuMsHojoKamokuInput", Sub(screen)
+                                                    Dim sheet As JalnorexMultiRowSheetEx = ChooseAccount(screen)
+                                                    DirectCast(screen.Controls.Find("optHojoShiyoKbn1", True).Single(), RadioButton).Checked = True
+                                                    Application.DoEvents()
+                                                    Dim view As DataGridView = BMenuJob.GridView(sheet)
+                                                    For Each typed In {New With {.Column = 0, .Text = "001"}, New With {.Column = 1, .Text = "テスト補助"}}
+                                                        sheet.ActivePosition = New MPosition(1, typed.Column, 0)
+                                                        sheet.EditState = True
+                                                        view.EditingControl.Text = typed.Text
+                                                        sheet.EditState = False
+                                                        Application.DoEvents()
+                                                    Next
+                                                    sheet.ActivePosition = New MPosition(1, 0, 0)
+                                                    BMenuJob.Press(screen, 3)
+                                                    stored = FtScreen.Rows("SELECT HojoCode, HojoName FROM M_ZaiHojoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 1 AND HojoNaibuID > 0")
+                                                    BMenuJob.Press(screen, 2)
+                                                End Sub)
+            Finally
+                PutBack(con, start)
+                PutBack(con, start, 1)
+            End Try
+        End Using
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal({"補助コード=001,補助名称=テスト補助", "科目コード=111,科目名称=現金", "補助コード=111-001,表示名称=テスト補助"}, shown)
+        Assert.Equal({"001|テスト補助"}, stored)
+    End Sub
+
+    ''' <summary>
     ''' 01-32 then 01-33: 131 given the tax kind 99 (未確定, whose sub-accounts carry their own) by a pick in its 課税種別 guide and
     ''' saved by 確認; in 01-33 a sub-account typed with the tax kind 10 and printed by F9 (PDF): the list prints on the
     ''' sub-account's line the tax values its grid shows (課税区分, 税率, 税率変更, 入力, 請求; the grid's "code:" left off).
@@ -332,12 +394,18 @@ Public Class CMsHojoKamokuInputTests
     End Sub
 
     ''' <summary>Puts back account 131 (its tax kinds and sub-account settings as seeded), its sub-accounts and the history rows written since start.</summary>
-    Private Shared Sub PutBack(ByVal con As SqlConnection, ByVal start As Date)
-        Exec(con, "DELETE FROM M_ZaiHojoZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", KamokuNaibuID)
-        Exec(con, "DELETE FROM M_ZaiHojoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", KamokuNaibuID)
-        Exec(con, "UPDATE M_ZaiKanjoKamoku SET HojoShiyoKbn = 0, SpaceHojoShiyoKbn = 0, HojoNameTenkiKbn = 0, HojoMeisaiOutputKbn = 0, KazeiKbn = 0, ZeirituKbn = '0', ZeiritsuHenkoKbn = '0', InputKbn = '0', SeikyuKbn = '2', TokureiName = '' WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", KamokuNaibuID)
-        Exec(con, "DELETE FROM M_ZaiHistoryMaster WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0 AND TimeStampDate >= @p1", KamokuNaibuID, start)
+    Private Shared Sub PutBack(ByVal con As SqlConnection, ByVal start As Date, Optional ByVal account As Integer = KamokuNaibuID)
+        Exec(con, "DELETE FROM M_ZaiHojoZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", account)
+        Exec(con, "DELETE FROM M_ZaiHojoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", account)
+        Exec(con, "UPDATE M_ZaiKanjoKamoku SET HojoShiyoKbn = 0, SpaceHojoShiyoKbn = 0, HojoNameTenkiKbn = 0, HojoMeisaiOutputKbn = 0, KazeiKbn = 0, ZeirituKbn = '0', ZeiritsuHenkoKbn = '0', InputKbn = '0', SeikyuKbn = '2', TokureiName = '' WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", account)
+        Exec(con, "DELETE FROM M_ZaiHistoryMaster WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0 AND TimeStampDate >= @p1", account, start)
     End Sub
+
+    ''' <summary>The headings of a grid's columns in view, each with what its first row shows (heading=value).</summary>
+    Private Shared Function ShownRow(ByVal grid As Control) As String
+        Dim view As DataGridView = BMenuJob.GridView(grid)
+        Return String.Join(",", view.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText & "=" & CStr(view(c.Index, 0).FormattedValue)))
+    End Function
 
     ''' <summary>Whether the button's face, inside its border, holds the drawn caption's pixels.</summary>
     Private Shared Function ShowsCaption(ByVal b As Control) As Boolean
