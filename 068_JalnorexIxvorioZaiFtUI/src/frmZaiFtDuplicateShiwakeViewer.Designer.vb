@@ -57,6 +57,7 @@ Partial Class frmZaiFtDuplicateShiwakeViewer
         Me.dgdShiwakeDenpyo.ColumnHeaders.Highlight = False
         Me.dgdShiwakeDenpyo.CustomToolTipInfo = SheetToolTipDataCollection1
         Me.dgdShiwakeDenpyo.Data = CType(resources.GetObject("dgdShiwakeDenpyo.Data"), GrapeCity.Win.ElTabelle.TemplateData)
+        Me.SetShiwakeDenpyoTemplate()
         Me.dgdShiwakeDenpyo.EditType = GrapeCity.Win.ElTabelle.EditType.Input
         Me.dgdShiwakeDenpyo.EvenBackColor = System.Drawing.Color.LightCyan
         Me.dgdShiwakeDenpyo.EvenFocusBackColor = System.Drawing.Color.Empty
