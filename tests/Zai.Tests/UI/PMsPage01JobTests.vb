@@ -405,6 +405,44 @@ Public Class PMsPage01JobTests
         Assert.Contains("1,200,000", text)
     End Sub
 
+    ''' <summary>
+    ''' 01-38: F7 (実績引用) opens the quotation of actuals with its basis (前期実績推定値); 設定 (Yes) lists the P/L accounts
+    ''' under their headings, each at the rate 100; 110 typed as 売上高's rate is shown, and F10 (開始, Yes) goes back to the
+    ''' budget.
+    ''' </summary>
+    <Fact>
+    Public Sub QuotedActualsListTheAccountsUnderTheirHeadings()
+        Dim basis As String = Nothing
+        Dim listed As New List(Of String)()
+        Dim closed As Boolean
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiMsNenkanYosanInyo" Then Return False
+                                    basis = f.Controls.Find("cboKijyunchi", True).Single().Text
+                                    DirectCast(f.Controls.Find("btnSettei", True).Single(), Button).PerformClick()
+                                    Application.DoEvents()
+                                    Dim sheet = DirectCast(f.Controls.Find("shtYosan", True).Single(), Sheet)
+                                    Dim view As DataGridView = BMenuJob.GridView(sheet)
+                                    Dim r As Integer = Enumerable.Range(0, sheet.MaxRows).First(Function(i) sheet(0, i).Text = "511")
+                                    sheet.ActivePosition = New Position(2, r)
+                                    sheet.EditState = True
+                                    view.EditingControl.Text = "110"
+                                    sheet.EditState = False
+                                    Application.DoEvents()
+                                    listed.Add(String.Join(",", Enumerable.Range(0, 4).Select(Function(c) view.Columns(c).HeaderText)))
+                                    For i As Integer = 0 To view.RowCount - 1
+                                        listed.Add(String.Join(",", Enumerable.Range(0, 4).Select(Function(c) CStr(view(c, i).FormattedValue))))
+                                    Next
+                                    BMenuJob.Press(f, 10)
+                                    closed = f.IsDisposed OrElse Not f.Visible
+                                    Return True
+                                End Function)
+        job.Run("mnuMsNenkanYosanInput", Sub(screen) BMenuJob.Press(screen, 7))
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("前期実績推定値", basis)
+        Assert.Equal({"科目コード,科目名,増減率,年間予算額", "511,売上高,110,0", "611,仕入高,100,0", "621,期首商品棚卸高,100,0", "631,期末商品棚卸高,100,0", "741,支払手数料,100,0", "811,材料仕入高,100,0"}, listed)
+        Assert.True(closed, "F10 left the quotation open")
+    End Sub
+
     ''' <summary>01-40: a mark typed into the first box is stored when the screen is confirmed (the client's marks start unnamed).</summary>
     <Fact>
     Public Sub TypedConfirmationMarkIsSaved()
