@@ -42,6 +42,7 @@ Partial Class ZaiFwImplantGuideBumon
         Me.shtBumon.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.shtBumon.CustomToolTipInfo = SheetToolTipDataCollection4
         Me.shtBumon.Data = CType(resources.GetObject("shtBumon.Data"), GrapeCity.Win.ElTabelle.TemplateData)
+        Me.SetBumonTemplate()
         Me.shtBumon.EditType = GrapeCity.Win.ElTabelle.EditType.NonEditable
         Me.shtBumon.ExitOnArrows = True
         Me.shtBumon.FocusBackColor = System.Drawing.Color.White

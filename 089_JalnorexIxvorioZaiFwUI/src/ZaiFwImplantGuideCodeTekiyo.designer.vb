@@ -36,6 +36,7 @@ Partial Class ZaiFwImplantGuideCodeTekiyo
         Me.shtKoteiTekiyo.ColumnHeaders.Highlight = False
         Me.shtKoteiTekiyo.CustomToolTipInfo = SheetToolTipDataCollection1
         Me.shtKoteiTekiyo.Data = CType(resources.GetObject("shtKoteiTekiyo.Data"), GrapeCity.Win.ElTabelle.TemplateData)
+        Me.SetKoteiTekiyoTemplate()
         Me.shtKoteiTekiyo.EditType = GrapeCity.Win.ElTabelle.EditType.ReadOnly
         Me.shtKoteiTekiyo.ExitOnArrows = True
         Me.shtKoteiTekiyo.FocusBackColor = System.Drawing.Color.White

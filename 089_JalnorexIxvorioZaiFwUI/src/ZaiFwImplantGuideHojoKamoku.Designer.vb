@@ -245,6 +245,7 @@ Partial Class ZaiFwImplantGuideHojoKamoku
         Me.shtHojoCode.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.shtHojoCode.CustomToolTipInfo = SheetToolTipDataCollection1
         Me.shtHojoCode.Data = CType(resources.GetObject("shtHojoCode.Data"), GrapeCity.Win.ElTabelle.TemplateData)
+        Me.SetHojoCodeTemplate()
         Me.shtHojoCode.EditType = GrapeCity.Win.ElTabelle.EditType.[ReadOnly]
         Me.shtHojoCode.ExitOnArrows = True
         Me.shtHojoCode.FocusBackColor = System.Drawing.Color.White
@@ -268,6 +269,7 @@ Partial Class ZaiFwImplantGuideHojoKamoku
         Me.shtHojoName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.shtHojoName.CustomToolTipInfo = SheetToolTipDataCollection2
         Me.shtHojoName.Data = CType(resources.GetObject("shtHojoName.Data"), GrapeCity.Win.ElTabelle.TemplateData)
+        Me.SetHojoNameTemplate()
         Me.shtHojoName.EditType = GrapeCity.Win.ElTabelle.EditType.[ReadOnly]
         Me.shtHojoName.ExitOnArrows = True
         Me.shtHojoName.FocusBackColor = System.Drawing.Color.White

@@ -72,6 +72,7 @@ Private Sub InitializeComponent()
         Me.shtKeyList.ColumnHeaders.Highlight = False
         Me.shtKeyList.CustomToolTipInfo = SheetToolTipDataCollection3
         Me.shtKeyList.Data = CType(resources.GetObject("shtKeyList.Data"), GrapeCity.Win.ElTabelle.TemplateData)
+        Me.SetKeyListTemplate()
         Me.shtKeyList.EditType = GrapeCity.Win.ElTabelle.EditType.InPlace
         Me.shtKeyList.ExitOnArrows = True
         Me.shtKeyList.FocusBackColor = System.Drawing.Color.White
@@ -97,6 +98,7 @@ Private Sub InitializeComponent()
         Me.shtKeyTekiyo.ColumnHeaders.Highlight = False
         Me.shtKeyTekiyo.CustomToolTipInfo = SheetToolTipDataCollection4
         Me.shtKeyTekiyo.Data = CType(resources.GetObject("shtKeyTekiyo.Data"), GrapeCity.Win.ElTabelle.TemplateData)
+        Me.SetKeyTekiyoTemplate()
         Me.shtKeyTekiyo.EditType = GrapeCity.Win.ElTabelle.EditType.InPlace
         Me.shtKeyTekiyo.ExitOnArrows = True
         Me.shtKeyTekiyo.FocusBackColor = System.Drawing.Color.White

@@ -181,6 +181,65 @@ Public Class J02SwJobTests
     End Sub
 
     ''' <summary>
+    ''' 02-31 with the sub-account, department and summary guides switched on and departments in use (the client's 機能選択
+    ''' and basic settings), 131 with a sub-account 001 あさひ銀行, 511 with departments, a department 101 本社, a key
+    ''' summary ｶﾞｽ (ガス代) and a code summary 101 (事務用品購入), the test's own: a voucher typed key by key (No. 82, 4/10):
+    ''' after 131 the 補助科目一覧 lists 001 あさひ銀行 under 補助コード順 and in the reading list's first pair (under あ か);
+    ''' after 001 and 511 the 部門一覧 lists 101 本社; after 101 and 5,000, at the summary, 摘要切替 (Shift+F9) shows the
+    ''' キー摘要一覧表 (ｶﾞｽ under キー項目, 01 ガス代 under 摘要内容１) and, pressed again, the コード摘要一覧表 (101
+    ''' 事務用品購入). No grid shows a header row of its own under its labels. The voucher is not confirmed.
+    ''' </summary>
+    <Fact>
+    Public Sub SubAccountDepartmentAndSummaryGuidesListTheirRows()
+        Dim hojo As String = Nothing, bumon As String = Nothing, keys As String = Nothing, code As String = Nothing
+        Dim settings As Object()() = {({"M_ZaiBasicInfo", "HojoGuideDispKbn", 1}), ({"M_ZaiBasicInfo", "BumonGuideDispKbn", 1}), ({"M_ZaiBasicInfo", "TekiyoGuideDispKbn", 1}), ({"M_ZaiBasicInfo", "BumonKanriShiyoKbn", 1})}
+        Db.Exec("UPDATE M_ZaiKanjoKamoku SET HojoShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 2")
+        Db.Exec("UPDATE M_ZaiKanjoKamoku SET BumonShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 5")
+        Db.Exec("INSERT INTO M_ZaiHojoKamoku (JimushoID, NaibuID, KamokuNaibuID, HojoCode, HojoNaibuID, HojoName, HyojiName, Furigana, KazeiKbn, DeleteKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 2, '001', 9082, @p0, @p0, @p1, 0, 0, 'zai01', '2026-04-01')", "あさひ銀行", "ｱｻﾋ")
+        Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 9082, '101', @p0, '', '0', '0', '0', '0', 1)", "本社")
+        Db.Exec("INSERT INTO M_ZaiTekiyoKey (JimushoID, NaibuID, KeyTekiyoNaibuID, KeyTekiyoKey, KeyTekiyoNumber, UseCount, Furigana, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 9082, @p0, 1, 0, @p0, 'zai01', '2026-04-01')", "ｶﾞｽ")
+        Db.Exec("INSERT INTO M_ZaiTekiyoKeyMeisai (JimushoID, NaibuID, KeyTekiyoNaibuID, KeyTekiyoNumber, UseCount, Tekiyo, Furigana, KariKashiKbn, KazeiKbn, ZeiRituKbn, InputKbn, SeikyuKbn, LastUpdateUserID, LastUpdateTime, TokureiName) VALUES ('0001', 1, 9082, 1, 0, @p0, @p1, '0', 0, '0', '0', '0', 'zai01', '2026-04-01', '')", "ガス代", "ｶﾞｽﾀﾞｲ")
+        Db.Exec("INSERT INTO M_ZaiTekiyoCode (JimushoID, NaibuID, CodeTekiyoID, Tekiyo, Furigana, KazeiKbn, ZeiRituKbn, KariKashiKbn, InputKbn, SeikyuKbn, TokureiName, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '101', @p0, @p1, 0, '0', '0', '0', '0', '', 'zai01', '2026-04-01')", "事務用品購入", "ｼﾞﾑﾖｳﾋﾝ")
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            ClientSettings.Run(settings, Sub()
+                                             job.Run("mnuSwShiwakeInput", Sub(screen)
+                                                                              Dim selector = screen.Controls.Find("GetsujiSelector1", True).Single()
+                                                                              If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then
+                                                                                  ClickMonth(screen.Controls.Find("Button1", True).Single())
+                                                                              End If
+                                                                              Keyboard(screen, "82~4~10~131~")
+                                                                              hojo = GuideFirstRow(screen, "shtHojoCode") & " / " & GuideFirstRow(screen, "shtHojoName")
+                                                                              Keyboard(screen, "001~511~")
+                                                                              bumon = GuideFirstRow(screen, "shtBumon")
+                                                                              Keyboard(screen, "101~5000~")
+                                                                              BMenuJob.Press(screen, 9, True)
+                                                                              keys = GuideFirstRow(screen, "shtKeyList") & " / " & GuideFirstRow(screen, "shtKeyTekiyo")
+                                                                              BMenuJob.Press(screen, 9, True)
+                                                                              code = GuideFirstRow(screen, "shtKoteiTekiyo")
+                                                                              screen.Close()
+                                                                              Application.DoEvents()
+                                                                          End Sub)
+                                         End Sub)
+        Finally
+            Db.Exec("DELETE FROM M_ZaiTekiyoCode WHERE JimushoID = '0001' AND NaibuID = 1 AND CodeTekiyoID = '101'")
+            Db.Exec("DELETE FROM M_ZaiTekiyoKeyMeisai WHERE JimushoID = '0001' AND NaibuID = 1 AND KeyTekiyoNaibuID = 9082")
+            Db.Exec("DELETE FROM M_ZaiTekiyoKey WHERE JimushoID = '0001' AND NaibuID = 1 AND KeyTekiyoNaibuID = 9082")
+            Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = 9082")
+            Db.Exec("DELETE FROM M_ZaiHojoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND HojoNaibuID = 9082")
+            Db.Exec("UPDATE M_ZaiKanjoKamoku SET HojoShiyoKbn = 0 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 2")
+            Db.Exec("UPDATE M_ZaiKanjoKamoku SET BumonShiyoKbn = 0 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 5")
+            Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND DenpyoNumber = 82")
+            Db.Exec("DELETE FROM T_FwkExclusion WHERE JimushoID = '0001' AND NaibuID = 1 AND DetailesFuncID = 'ZaiF'")
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("補助コード順=001,補助コード順=あさひ銀行 / あ=001,か=あさひ銀行", hojo)
+        Assert.Equal("部     門     一     覧=101,部     門     一     覧=本社", bumon)
+        Assert.Equal("キー項目=ｶﾞｽ / 摘  要  内  容  １=01,摘  要  内  容  １=ガス代", keys)
+        Assert.Equal("コ  ー  ド  摘  要  一  覧  表=101,コ  ー  ド  摘  要  一  覧  表=事務用品購入", code)
+    End Sub
+
+    ''' <summary>
     ''' 02-31 with the summary guide switched on and a summary of 売上高 (the test's own): a voucher typed key by key (No. 79,
     ''' 4/10, 131 to 511, 120,000) stops at the 摘要 box with the 連想摘要 guide shown; its summary double-clicked with the mouse
     ''' goes into the 摘要 box. The voucher is not confirmed.
