@@ -68,6 +68,7 @@ Partial Class ZaiFwImplantGuideTannitsuJisho
         Me.shtShiwakeJishoMeisai.ColumnHeaders.Highlight = False
         Me.shtShiwakeJishoMeisai.CustomToolTipInfo = SheetToolTipDataCollection1
         Me.shtShiwakeJishoMeisai.Data = CType(resources.GetObject("shtShiwakeJishoMeisai.Data"), GrapeCity.Win.ElTabelle.TemplateData)
+        Me.SetShiwakeJishoMeisaiTemplate()
         Me.shtShiwakeJishoMeisai.EditType = CType(2, GrapeCity.Win.ElTabelle.EditType)
         Me.shtShiwakeJishoMeisai.ExitOnArrows = True
         Me.shtShiwakeJishoMeisai.FocusBackColor = System.Drawing.Color.White
@@ -101,6 +102,7 @@ Partial Class ZaiFwImplantGuideTannitsuJisho
         Me.shtShiwakeJisho.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.shtShiwakeJisho.CustomToolTipInfo = SheetToolTipDataCollection2
         Me.shtShiwakeJisho.Data = CType(resources.GetObject("shtShiwakeJisho.Data"), GrapeCity.Win.ElTabelle.TemplateData)
+        Me.SetShiwakeJishoTemplate()
         Me.shtShiwakeJisho.EditType = CType(2, GrapeCity.Win.ElTabelle.EditType)
         Me.shtShiwakeJisho.EnterMoveDirection = Framework.UI.JalnorexMultiRowSheetEx.Direction.Right
         Me.shtShiwakeJisho.ExitOnArrows = True
