@@ -16,7 +16,6 @@ Namespace GrapeCity.Win.Input
         Left
         Right
         [Next]
-        NextControl
         PreviousControl
         CharInput
         CommitExit
@@ -24,6 +23,8 @@ Namespace GrapeCity.Win.Input
         AutomaticAdvance = 1001
         CancelEdit = 1002
         EnterKey = [Enter]
+        ' The forward exit by the Enter key as the journal dictionary box (and others' KeyExit) names it, beside Tab
+        NextControl = [Enter]
         Escape = 1003
         F2 = 1004
         PageDown = 1005

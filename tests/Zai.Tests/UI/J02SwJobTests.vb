@@ -282,6 +282,42 @@ Public Class J02SwJobTests
     End Sub
 
     ''' <summary>
+    ''' 02-31 with the journal dictionary in use and a dictionary entry 5 売上入金 (131 to 511, 110,000; the test's own): after the
+    ''' voucher number (No. 84) 辞書呼出 (Shift+F2), the entry's code 5 typed into the 仕訳辞書 box and Enter quote its line into the
+    ''' input area (131, 511, 110,000). The voucher is not confirmed.
+    ''' </summary>
+    <Fact>
+    Public Sub ADictionaryCodeTypedQuotesItsEntry()
+        Dim quoted As String = Nothing
+        Db.Exec("INSERT INTO M_ZaiShiwakeJisho (JimushoID, NaibuID, EntryStyleKbn, JishoID, JishoCode, TorihikiTekiyoName, TorihikiTekiyoNameFurigana, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 9084, '5', @p0, @p1, 'zai01', '2026-04-01')", "売上入金", "ｳﾘｱｹﾞ")
+        Db.Exec("INSERT INTO M_ZaiShiwakeJishoMeisai (JimushoID, NaibuID, JishoID, MeisaiID, KariKamokuNaibuID, KashiKamokuNaibuID, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, Kingaku, Tekiyo, KariSeikyuKbn, KashiSeikyuKbn, ShohizeiKingaku, TokureiName, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 9084, 1, 2, 5, '0', '0', 0, '1', '5', 10, 110000, @p0, '2', '2', 10000, '', 'zai01', '2026-04-01')", "商品売上")
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            ClientSettings.Run({({"M_ZaiBasicInfo", "ShiwakeJishoKbn", 1})}, Sub()
+                                                                                  job.Run("mnuSwShiwakeInput", Sub(screen)
+                                                                                                                   Dim selector = screen.Controls.Find("GetsujiSelector1", True).Single()
+                                                                                                                   If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then
+                                                                                                                       ClickMonth(screen.Controls.Find("Button1", True).Single())
+                                                                                                                   End If
+                                                                                                                   Keyboard(screen, "84~")
+                                                                                                                   BMenuJob.Press(screen, 2, True)
+                                                                                                                   Keyboard(screen, "5~")
+                                                                                                                   quoted = String.Join(" ", {"uclKariKamokuCode", "uclKashiKamokuCode", "txtKingaku"}.Select(Function(n) screen.Controls.Find(n, True).Single().Text))
+                                                                                                                   screen.Close()
+                                                                                                                   Application.DoEvents()
+                                                                                                               End Sub)
+                                                                              End Sub)
+        Finally
+            Db.Exec("DELETE FROM M_ZaiShiwakeJishoMeisai WHERE JimushoID = '0001' AND NaibuID = 1 AND JishoID = 9084")
+            Db.Exec("DELETE FROM M_ZaiShiwakeJisho WHERE JimushoID = '0001' AND NaibuID = 1 AND JishoID = 9084")
+            Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND DenpyoNumber = 84")
+            Db.Exec("DELETE FROM T_FwkExclusion WHERE JimushoID = '0001' AND NaibuID = 1 AND DetailesFuncID = 'ZaiF'")
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("131 511 110,000", quoted)
+    End Sub
+
+    ''' <summary>
     ''' 02-31 with the summary guide switched on and a summary of 売上高 (the test's own): a voucher typed key by key (No. 79,
     ''' 4/10, 131 to 511, 120,000) stops at the 摘要 box with the 連想摘要 guide shown; its summary double-clicked with the mouse
     ''' goes into the 摘要 box. The voucher is not confirmed.
