@@ -72,6 +72,40 @@ Public Class J02GtOutputJobTests
         Assert.Matches(New Regex("KanjoKamokuCode: 131\r?\n(?:(?!===).*\r?\n)*?.*KariKingaku\(\d+\):\s+121,000"), result.Text)
     End Sub
 
+    ''' <summary>
+    ''' 02-52 as 検索元帳: its search sheet is headed 摘要 and 開始残高, and the account typed (普通預金, May to May) shows
+    ''' its opening balance, April's 121,000, under 開始残高. The voucher is removed at the end.
+    ''' </summary>
+    <Fact>
+    Public Sub SearchLedgerShowsTheTypedAccountsOpeningBalance()
+        Dim headings As String = Nothing
+        Dim balance As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                InsertVoucher(con)
+                job.Run("mnuGtMotochoOutput", Sub(screen)
+                                                  DirectCast(screen.Controls.Find("optMotochoKino1", True).Single(), RadioButton).Checked = True
+                                                  For Each month As String In {"uclFromOutputMonth", "uclToOutputMonth"}
+                                                      DirectCast(screen.Controls.Find(month, True).Single(), ZaiFwTsukiAppointTextEditor).Value = 5
+                                                  Next
+                                                  Dim account As Control = screen.Controls.Find("uclShoriKamokuHojoCode", True).Single().Controls(1)
+                                                  BMenuJob.Type(account.Controls.Find("txtKamokuCode", True).Single(), "131")
+                                                  PMsPage01JobTests.Validated(account)
+                                                  Dim view = BMenuJob.GridView(screen.Controls.Find("shtTekiyo", True).Single())
+                                                  headings = String.Join("|", view.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.HeaderText))
+                                                  balance = CStr(view(1, 0).FormattedValue)
+                                              End Sub)
+            Finally
+                DeleteVoucher(con)
+            End Try
+        End Using
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("摘要|開始残高", headings)
+        Assert.Equal("121,000", balance)
+    End Sub
+
     <Fact>
     Public Sub TrialBalancePrintsAprilsAmounts()
         Dim result = Print("mnuGtShisanhyoOutput", "ZaiGtHokokushikiShisanhyoOutputEditControl", "uclFromOutputMonthID uclToOutputMonthID")
