@@ -358,6 +358,38 @@ Public Class M2SwJournalScreensTests
         Assert.Equal("5-5", months)
     End Sub
 
+    ''' <summary>
+    ''' 02-38's 売上科目指定 (F3): the sales accounts dialog lists the account the calculation takes its sales from under
+    ''' its headings, 511 売上高, and no more columns.
+    ''' </summary>
+    <Fact>
+    Public Sub TheSalesAccountsDialogListsTheSalesAccountUnderItsHeadings()
+        Dim shown As String = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name = "frmZaiSwJidoTanaoroshiTsukiShitei" Then
+                                        TypeInto(Field(Of Control)(Field(Of Control)(f, "uclFromShoriTsuki"), "txtTsukiAppoint"), "4")
+                                        TypeInto(Field(Of Control)(Field(Of Control)(f, "uclToShoriTsuki"), "txtTsukiAppoint"), "4")
+                                    ElseIf f.Name = "frmZaiSwGenkaHiritsuShitei" Then
+                                        TypeInto(Field(Of Control)(f, "txtTokiGenkaHiritsu"), "70")
+                                    ElseIf f.Name = "frmZaiSwShohinUriageKamokuCode" Then
+                                        Dim view = BMenuJob.GridView(Field(Of Control)(f, "shtKamokuList"))
+                                        shown = String.Join("|", view.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText & "=" & CStr(view(c.Index, 0).FormattedValue)))
+                                        f.Close()
+                                        Return True
+                                    Else
+                                        Return False
+                                    End If
+                                    Field(Of Control)(f, "btnOK").Focus()
+                                    Application.DoEvents()
+                                    Field(Of Button)(f, "btnOK").PerformClick()
+                                    Return True
+                                End Function)
+        ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "SaishuShoriTsukiToki", 4}, New Object() {"M_ZaiBasicInfo", "GenkaHiritsu", 0}},
+                           Sub() job.Run("mnuSwJidoTanaoroshiKeisan", Sub(screen) BMenuJob.Press(screen, 3)))
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+        Assert.Equal("コード=511|勘定科目名称=売上高", shown)
+    End Sub
+
     ''' <summary>The cash book's May (the month selector's second month) and book 111 (taken when the box is left).</summary>
     Private Shared Sub ChooseCashBook(book As Form)
         ClickMay(book)
