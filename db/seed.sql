@@ -2014,6 +2014,16 @@ INSERT INTO M_ZaiChohyoName (JimushoID, ChohyoNumber, ChohyoName, LastUpdateUser
 INSERT INTO M_ZaiChohyoName (JimushoID, ChohyoNumber, ChohyoName, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 10, N'営業収支表', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiChohyoName (JimushoID, ChohyoNumber, ChohyoName, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 12, N'限界利益推移表', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiChohyoName (JimushoID, ChohyoNumber, ChohyoName, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 14, N'部門別業績評価表', N'zai01', N'2026-04-01');
+-- The client's breakdowns of the trial balance (M_ZaiGokeiUchiwake), report 5 (報告式) and 6 (勘定式): one row per breakdown
+-- number 1 to 10, as 13-61's 内訳表題 (019 frmZaiSpUchiwakeTitleSettei: rows 1-9 by position, its Closing writes each back)
+-- and the trial-balance style's 内訳設定 (058 frmZaiFw2UchiwakeSettei.GetGokeiUchiwake: 1 to 10) read them; titles left for
+-- the user to type, output kind 1 (表内, 063 ZaiGtHokokushikiShisanhyoOutputEdit OutputKbnHyonai). No seeded line names a
+-- breakdown (UchiwakeNumber 0), so the printed trial balance is as before.
+INSERT INTO M_ZaiGokeiUchiwake (JimushoID, NaibuID, ChohyoNumber, UchiwakeNumber, UchiwakeHyodai, KamokuTaikeiNaibuID, OutputKbn, LastUpdateUserID, LastUpdateTime)
+SELECT N'0001', 1, C.ChohyoNumber, U.UchiwakeNumber, N'', 1, N'1', N'zai01', N'2026-04-01'
+  FROM (SELECT 5 AS ChohyoNumber UNION ALL SELECT 6) AS C
+  CROSS JOIN (SELECT 1 AS UchiwakeNumber UNION ALL SELECT 2 UNION ALL SELECT 3 UNION ALL SELECT 4 UNION ALL SELECT 5 UNION ALL SELECT 6
+              UNION ALL SELECT 7 UNION ALL SELECT 8 UNION ALL SELECT 9 UNION ALL SELECT 10) AS U;
 -- The sign each account and total account carries into its total (TotalSeifuKbn / SeifuKbn): the code reads 'P' (plus) or
 -- 'M' (minus), as the detailed-output settings write it (019 frmZaiSpShosaiSettei.3.vb:186); the seeded ones all add.
 UPDATE M_ZaiKanjoKamoku SET TotalSeifuKbn = N'P' WHERE JimushoID = N'0001' AND NaibuID = 1;
@@ -2070,6 +2080,9 @@ SELECT T.KamokuTaikeiNaibuID, C.JimushoID, C.NaibuID, C.ChohyoNumber, C.HyoKbn, 
 INSERT INTO M_ZaiChohyoInyoKamokuGenpon (KamokuTaikeiNaibuID, JimushoID, NaibuID, HyoKbn, GyoRenban, ChohyoNumber, InyoKamokuKbn, InyoKamokuNaibuID, DisplayGyoRenbanOn, ShiyoKbn, KousinKbn, KamokuCode, KamokuCodeChar, DisplayGyoRenbanOff, ColumnOff, ColumnOn, ChohyoKamokuName, LastUpdateUserID, LastUpdateTime)
 SELECT T.KamokuTaikeiNaibuID, C.JimushoID, C.NaibuID, C.HyoKbn, C.GyoRenban, C.ChohyoNumber, C.InyoKamokuKbn, C.InyoKamokuNaibuID, C.DisplayGyoRenbanOn, C.ShiyoKbn, C.KousinKbn, C.KamokuCode, C.KamokuCodeChar, C.DisplayGyoRenbanOff, C.ColumnOff, C.ColumnOn, C.ChohyoKamokuName, C.LastUpdateUserID, C.LastUpdateTime
   FROM M_ZaiChohyoInyoKamoku AS C CROSS JOIN M_ZaiKamokuTaikei AS T WHERE C.JimushoID = N'0001' AND C.NaibuID = 1 AND T.JimushoID = N'0001';
+INSERT INTO M_ZaiGokeiUchiwakeGenpon (JimushoID, NaibuID, KamokuTaikeiNaibuID, ChohyoNumber, UchiwakeNumber, UchiwakeHyodai, OutputKbn, LastUpdateUserID, LastUpdateTime)
+SELECT C.JimushoID, C.NaibuID, T.KamokuTaikeiNaibuID, C.ChohyoNumber, C.UchiwakeNumber, C.UchiwakeHyodai, C.OutputKbn, C.LastUpdateUserID, C.LastUpdateTime
+  FROM M_ZaiGokeiUchiwake AS C CROSS JOIN M_ZaiKamokuTaikei AS T WHERE C.JimushoID = N'0001' AND C.NaibuID = 1 AND T.JimushoID = N'0001';
 INSERT INTO M_ZaiKanjoKamokuGenpon (KamokuTaikeiNaibuID, JimushoID, KamokuNaibuID, ShiyoKbn, KamokuCode, KamokuCodeChar, KamokuName, HyojiName, Furigana, KubunHenkoKbn, YosoKbn, KariKashiKbn, BSPLKbn, TotalHyoKbn, TotalGyoKbn, TotalLevelKbn, TotalSeifuKbn, ShukeisakiNaibuID, BumonShiyoKbn, ProjectShiyoKbn, KazeiKbn, ZeirituKbn, ZeiritsuHenkoKbn, InputKbn, SeikyuKbn, GokeiTenkiKbn, HojoShiyoKbn, SpaceHojoShiyoKbn, HojoNameTenkiKbn, HojoMeisaiOutputKbn, GuideDispKbn, ShuyoChangeKbn, NaibuID, LastUpdateUserID, LastUpdateTime, TokureiName)
 SELECT 2, C.JimushoID, 30, C.ShiyoKbn, 751, N'751', N'消耗品費', N'消耗品費', C.Furigana, C.KubunHenkoKbn, C.YosoKbn, C.KariKashiKbn, C.BSPLKbn, C.TotalHyoKbn, C.TotalGyoKbn, C.TotalLevelKbn, C.TotalSeifuKbn, C.ShukeisakiNaibuID, C.BumonShiyoKbn, C.ProjectShiyoKbn, C.KazeiKbn, C.ZeirituKbn, C.ZeiritsuHenkoKbn, C.InputKbn, C.SeikyuKbn, C.GokeiTenkiKbn, C.HojoShiyoKbn, C.SpaceHojoShiyoKbn, C.HojoNameTenkiKbn, C.HojoMeisaiOutputKbn, C.GuideDispKbn, C.ShuyoChangeKbn, C.NaibuID, C.LastUpdateUserID, C.LastUpdateTime, C.TokureiName
   FROM M_ZaiKanjoKamoku AS C WHERE C.JimushoID = N'0001' AND C.NaibuID = 1 AND C.KamokuNaibuID = 7;

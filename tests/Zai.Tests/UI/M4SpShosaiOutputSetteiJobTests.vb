@@ -300,6 +300,61 @@ Public Class M4SpShosaiOutputSetteiJobTests
         Next
     End Sub
 
+    ''' <summary>
+    ''' 13-61, 試算表's 設定, F5 内訳表題 (frmZaiSpUchiwakeTitleSettei): the breakdowns' titles stand in one column headed
+    ''' 内訳表題; a title typed with Enter into the first row and 閉じる (F12) store it as the title of breakdown 1 of report 5,
+    ''' and F5 again shows it. The title is put back at the end.
+    ''' </summary>
+    <Fact>
+    Public Sub ABreakdownTitleTypedIsStoredAndShowsAgain()
+        Dim heading As String = Nothing, shown As String = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name = "frmZaiSpUchiwakeTitleSettei" Then
+                                        Dim sheet As JalnorexSheetEx = DirectCast(f.Controls.Find("shtUchiwakeTitleSettei", True).Single(), JalnorexSheetEx)
+                                        Dim view As DataGridView = BMenuJob.GridView(sheet)
+                                        If heading Is Nothing Then
+                                            heading = String.Join("|", view.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText))
+                                            MouseClick(view, view.GetCellDisplayRectangle(0, 0, False))
+                                            Dim keyboard As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.ContainsFocus)
+                                            If keyboard IsNot Nothing Then J02SwJobTests.Keyboard(keyboard, "M4T1~")
+                                            BMenuJob.Press(f, 12)
+                                        Else
+                                            shown = sheet(0, 0).Text
+                                            f.Close()
+                                        End If
+                                        Return True
+                                    End If
+                                    If f.Name <> "frmZaiSpChohyobetsuSettei" Then Return False
+                                    BMenuJob.Press(f, 5)
+                                    BMenuJob.Press(f, 5)
+                                    f.Close()
+                                    Return True
+                                End Function)
+        Dim before As Object() = Nothing, stored As Object = Nothing
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            before = Read(con)
+        End Using
+        Try
+            job.Run("mnuSpShosaiOutputSetteiInput", Sub(screen)
+                                                       Dim list As Control = screen.Controls.Find("shtChohyoBetuSetteiInfo", True).Single()
+                                                       BMenuJob.Click(list, 2, 1)
+                                                       BMenuJob.Click(list, 2, 1)
+                                                   End Sub)
+            stored = Db.Scalar("SELECT UchiwakeHyodai FROM M_ZaiGokeiUchiwake WHERE JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 5 AND UchiwakeNumber = 1")
+        Finally
+            Db.Exec("UPDATE M_ZaiGokeiUchiwake SET UchiwakeHyodai = N'' WHERE JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 5")
+            Using con As SqlConnection = Connection.Create("Pap05DB")
+                con.Open()
+                Restore(con, before)
+            End Using
+        End Try
+        Assert.True(job.Errors.Count = 0 AndAlso Not job.Messages.Any(Function(m) m.Contains("エラー")), String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+        Assert.Equal("内訳表題", heading)
+        Assert.Equal("M4T1", stored)
+        Assert.Equal("M4T1", shown)
+    End Sub
+
     ''' <summary>A left click in the middle of the area of the control, through its mouse messages</summary>
     Friend Shared Sub MouseClick(ByVal target As Control, ByVal area As System.Drawing.Rectangle)
         Dim at As New IntPtr((area.Y + area.Height \ 2) << 16 Or (area.X + area.Width \ 2))
