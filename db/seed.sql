@@ -893,6 +893,14 @@ INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemNa
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 61, N'2', N'取締役', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 62, N'1', N'監査役', N'zai01', N'2026-04-01');
 
+-- the output kinds of the trial balance's breakdowns offered by its style's 内訳設定 (058 frmZaiFw2UchiwakeSettei: KbnNameID 86
+-- for breakdowns 1-5, 87 for 6-10; the chosen item's ID is stored as M_ZaiGokeiUchiwake.OutputKbn): the two kinds the printed
+-- trial balance names (063 ZaiGtHokokushikiShisanhyoOutputEdit: 出力区分 1 表内, 2 内訳)
+INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime)
+SELECT N'0001', K.ID, I.ItemID, I.ItemName, N'zai01', N'2026-04-01'
+  FROM (SELECT 86 AS ID UNION ALL SELECT 87) AS K
+ CROSS JOIN (SELECT N'1' AS ItemID, N'表内' AS ItemName UNION ALL SELECT N'2', N'内訳') AS I;
+
 -- the journal export items (M_ZaiShiwakeDataExportKomoku: 019 frmZaiSpShiwakeDataChushutsu lists them, SetHedder writes
 -- their names as the CSV's titles and GetMeisaiValue fills each from the journal column of the same meaning): the names
 -- of the journal import's fields (019 frmZaiSpShiwakeDataImport.3/.4.vb) and of the journal diary's CSV (038

@@ -421,6 +421,45 @@ Public Class J02GtOutputJobTests
         Assert.DoesNotContain("Label lblCode_c3", result.Text)
     End Sub
 
+    ''' <summary>
+    ''' 02-54's 出力様式 (F6), 内訳設定 (frmZaiFw2UchiwakeSettei): the breakdowns stand in rows under the headings 内訳 and
+    ''' 出力設定; 内訳 chosen in the 出力設定 of the first row and ＯＫ store it as the output kind of breakdown 1 of the
+    ''' trial balance (報告式, report 5): '2'. The kinds are put back at the end.
+    ''' </summary>
+    <Fact>
+    Public Sub ABreakdownsOutputChosenInTheStylesBreakdownSettingIsStored()
+        Dim headings As String = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name = "frmZaiFw2UchiwakeSettei" Then
+                                        Dim sheet = DirectCast(f.Controls.Find("shtUchiwakeSettei", True).Single(), Jalnorex.Ixvorio.Framework.UI.JalnorexSheetEx)
+                                        Dim view As DataGridView = BMenuJob.GridView(sheet)
+                                        headings = String.Join("|", view.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText))
+                                        BMenuJob.Click(sheet, 1, 0)
+                                        sheet.EditState = True
+                                        view.EditingControl.Text = "内訳"
+                                        sheet.EditState = False
+                                        Application.DoEvents()
+                                        DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
+                                        Return True
+                                    End If
+                                    Dim found = f.Controls.Find("btnUchiwakeSettei", True)
+                                    If found.Length = 0 Then Return False
+                                    DirectCast(found(0), Button).PerformClick()
+                                    BMenuJob.Press(f, 12)
+                                    Return True
+                                End Function)
+        Dim stored As Object = Nothing
+        Try
+            job.Run("mnuGtShisanhyoOutput", Sub(screen) BMenuJob.Press(screen, 6))
+            stored = Db.Scalar("SELECT OutputKbn FROM M_ZaiGokeiUchiwake WHERE JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 5 AND UchiwakeNumber = 1")
+        Finally
+            Db.Exec("UPDATE M_ZaiGokeiUchiwake SET OutputKbn = N'1' WHERE JimushoID = '0001' AND NaibuID = 1")
+        End Try
+        Assert.True(job.Errors.Count = 0 AndAlso Not job.Messages.Any(Function(m) m.Contains("エラー")), String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+        Assert.Equal("内訳|出力設定", headings)
+        Assert.Equal("2", stored)
+    End Sub
+
     ''' <summary>On a style dialog: chooses the paper of that name in its 用紙の種類 list (False if the dialog has no such list or choice).</summary>
     Private Shared Function ChoosePaper(dialog As Form, list As String, paper As String) As Boolean
         Dim found = dialog.Controls.Find(list, True)
