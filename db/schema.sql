@@ -5113,106 +5113,6 @@ CREATE TABLE [V_ZaiChohyoOrderGenponEx] (
     [KamokuSeikyuKbn] nvarchar(2) NULL
 );
 
--- V_ZaiMotochoShiwakeDenpyo: typed DataSet VZaiMotochoShiwakeDenpyoData.2.Designer.vb (view in the original database; a table here)
-CREATE TABLE [V_ZaiMotochoShiwakeDenpyo] (
-    [JimushoID] nvarchar(20) NULL,
-    [NaibuID] int NULL,
-    [SerialNumber] int NULL,
-    [DeleteKbn] bit NULL,
-    [KessanKbn] nvarchar(2) NULL,
-    [NaibuTorihikiKbn] bit NULL,
-    [InputSortNumber] int NULL,
-    [DenpyoNumber] int NULL,
-    [DenpyoDate] datetime NULL,
-    [KariKamokuNaibuID] int NULL,
-    [KariHojoNaibuID] int NULL,
-    [KariBumonNaibuID] int NULL,
-    [KariKingaku] decimal(15,0) NULL,
-    [KariInputKbn] nvarchar(2) NULL,
-    [KariZeiritsuKbn] nvarchar(2) NULL,
-    [KariKazeiKbn] int NULL,
-    [KariSeikyuKbn] nvarchar(2) NULL,
-    [KashiKamokuNaibuID] int NULL,
-    [KashiHojoNaibuID] int NULL,
-    [KashiBumonNaibuID] int NULL,
-    [KashiKingaku] decimal(15,0) NULL,
-    [KashiInputKbn] nvarchar(2) NULL,
-    [KashiZeiritsuKbn] nvarchar(2) NULL,
-    [KashiKazeiKbn] int NULL,
-    [KashiSeikyuKbn] nvarchar(2) NULL,
-    [Kingaku] decimal(15,0) NULL,
-    [Tekiyo] nvarchar(400) NULL,
-    [KakuninMarkNaibuID] int NULL,
-    [InputStyleKbn] nvarchar(2) NULL,
-    [ModeKbn] nvarchar(2) NULL,
-    [RowVersion] timestamp,
-    [LastUpdateUserID] nvarchar(20) NULL,
-    [LastUpdateTime] datetime NULL,
-    [JiKamokuNaibuID] int NULL,
-    [JiKamokuCode] int NULL,
-    [JiHyojiName] nvarchar(100) NULL,
-    [JiHojoNaibuID] int NULL,
-    [JiHojoCode] nvarchar(20) NULL,
-    [JiHojoHyojiName] nvarchar(100) NULL,
-    [JiBumonNaibuID] int NULL,
-    [JiBumonCode] nvarchar(20) NULL,
-    [JiBumonName] nvarchar(100) NULL,
-    [JiInputKbn] nvarchar(2) NULL,
-    [JiInputKbnName] nvarchar(100) NULL,
-    [JiZeiritsuKbn] nvarchar(2) NULL,
-    [JiZeiritsu] decimal(9,4) NULL,
-    [JiZeiritsuKbnName] nvarchar(100) NULL,
-    [JiKazeiKbn] int NULL,
-    [JiKazeiKbnName] nvarchar(100) NULL,
-    [JiSeikyuKbn] nvarchar(2) NULL,
-    [JiSeikyuKbnName] nvarchar(100) NULL,
-    [JiKariKashiFlg] nvarchar(2) NULL,
-    [JiHojoShiyoKbn] bit NULL,
-    [JiJodanInputKazeiKbnName] nvarchar(100) NULL,
-    [JiGedanZeiritsuKbnName] nvarchar(100) NULL,
-    [AiteKamokuNaibuID] int NULL,
-    [AiteKamokuCode] int NULL,
-    [AiteHyojiName] nvarchar(100) NULL,
-    [AiteHojoNaibuID] int NULL,
-    [AiteHojoCode] nvarchar(20) NULL,
-    [AiteHojoHyojiName] nvarchar(100) NULL,
-    [AiteBumonNaibuID] int NULL,
-    [AiteBumonCode] nvarchar(20) NULL,
-    [AiteBumonName] nvarchar(100) NULL,
-    [AiteHojoShiyoKbn] bit NULL,
-    [MotoKariKingaku] decimal(15,0) NULL,
-    [MotoKashiKingaku] decimal(15,0) NULL,
-    [KessanTsukiKbn] nvarchar(2) NULL,
-    [JiKamokuHojoCode] nvarchar(20) NULL,
-    [AiteKamokuHojoCode] nvarchar(20) NULL,
-    [KariKamokuHojoCode] nvarchar(20) NULL,
-    [KashiKamokuHojoCode] nvarchar(20) NULL,
-    [ZeikomiKingaku] decimal(15,0) NULL,
-    [FusenTitle] nvarchar(100) NULL,
-    [FusenText] nvarchar(400) NULL,
-    [FusenColorKbn] int NULL,
-    [KariKamokuCode] int NULL,
-    [KariHojoCode] nvarchar(20) NULL,
-    [KashiKamokuCode] int NULL,
-    [KashiHojoCode] nvarchar(20) NULL,
-    [Zandaka] decimal(15,0) NULL,
-    [Syubetsu] int NULL,
-    [Tukisuu] int NULL,
-    [MotoYY] int NULL,
-    [MotoMMDD] nvarchar(100) NULL,
-    [ColorFlg] bit NULL,
-    [AnMatchKbn] nvarchar(2) NULL,
-    [Page] int NULL,
-    [MotochoSortKey] int NULL,
-    [TekiyoMotochoNo] int NULL,
-    [JiKamokuCodeChar] nvarchar(100) NULL,
-    [AiteKamokuCodeChar] nvarchar(100) NULL,
-    [JiHojoNULL] int NULL,
-    [JiBumonNULL] int NULL,
-    [AiteHojoNULL] int NULL,
-    [AiteBumonNULL] int NULL
-);
-
 -- V_ZaiShiwakeDenpyoInputBase: columns from the SQL of VZaiShiwakeDenpyoInputBaseDac.vb (view in the original database; a table here)
 CREATE TABLE [V_ZaiShiwakeDenpyoInputBase] (
     [JimushoID] nvarchar(20) NULL,
@@ -5377,6 +5277,72 @@ SELECT D.*,
   LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS SB ON SB.JimushoID = D.JimushoID AND SB.NaibuID = D.NaibuID AND SB.BumonNaibuID = D.KashiBumonNaibuID
   LEFT JOIN M_ZaiZeiritsu AS RZ ON RZ.JimushoID = D.JimushoID AND RZ.ZeiritsuKbn = D.KariZeiritsuKbn AND CAST(D.DenpyoDate AS datetime) BETWEEN RZ.ZeiritsuTekiyoKikanFrom AND RZ.ZeiritsuTekiyoKikanTo
   LEFT JOIN M_ZaiZeiritsu AS SZ ON SZ.JimushoID = D.JimushoID AND SZ.ZeiritsuKbn = D.KashiZeiritsuKbn AND CAST(D.DenpyoDate AS datetime) BETWEEN SZ.ZeiritsuTekiyoKikanFrom AND SZ.ZeiritsuTekiyoKikanTo
+GO
+
+-- V_ZaiMotochoShiwakeDenpyo: the vouchers as the search ledger reads them (024 ZaiFw2VMotochoShiwakeDenpyoDac for 046
+-- ZaiGtSearchMotochoLogic, 007 VZaiMotochoShiwakeDenpyoDac): a view here, over V_ZaiShiwakeDenpyoOutput, so a voucher that keeps
+-- its outside tax stands as its rows there (IsZeinukiSeparation, IsMenzei, each side's codes, the posted amounts). Each row stands
+-- once per side as the ledger of that side's account sees it: JiKariKashiFlg '0' the debit side (Ji = Kari, Aite = Kashi, its
+-- posted amount in MotoKariKingaku), '1' the credit side (Ji = Kashi, Aite = Kari, in MotoKashiKingaku); MotoKari/KashiShohizeiKingaku
+-- the own side's tax. The own and counter side's account code/char/display name/sub-account use, sub-account code/display name,
+-- department code/name and department/project use come from those masters, the voucher's sticky note (title, text, colour) from
+-- M_ZaiFusen; the own side's input name (KbnNameID 1, item 2), rate name (for the voucher's date)
+-- and tax category name (HyojiName2) as the voucher search (routines.sql) takes them. The account+sub-account keys are the code
+-- padded to 4 and the sub-account to 3, as 046 builds its range bounds; KessanTsukiKbn puts the closing vouchers (KessanKbn 2)
+-- after the others; Syubetsu 10 is 046's kind of a voucher line. ZeikomiKingaku is NULL and the note colour name and check
+-- mark name are not in it: how the original view derived them is not in the code.
+CREATE VIEW V_ZaiMotochoShiwakeDenpyo AS
+SELECT S.*,
+       JK.KamokuCode AS JiKamokuCode, JK.KamokuCodeChar AS JiKamokuCodeChar, JK.HyojiName AS JiHyojiName, JK.HojoShiyoKbn AS JiHojoShiyoKbn,
+       JH.HojoCode AS JiHojoCode, JH.HyojiName AS JiHojoHyojiName, JB.BumonCode AS JiBumonCode, JB.BumonName AS JiBumonName,
+       ISNULL(JN.KbnNameItemName2, '') AS JiInputKbnName, JZ.Zeiritsu AS JiZeiritsu, ISNULL(JZ.ZeiritsuName, '') AS JiZeiritsuKbnName,
+       ISNULL(JC.HyojiName2, '') AS JiKazeiKbnName,
+       AK.KamokuCode AS AiteKamokuCode, AK.KamokuCodeChar AS AiteKamokuCodeChar, AK.HyojiName AS AiteHyojiName, AK.HojoShiyoKbn AS AiteHojoShiyoKbn,
+       AH.HojoCode AS AiteHojoCode, AH.HyojiName AS AiteHojoHyojiName, AB.BumonCode AS AiteBumonCode, AB.BumonName AS AiteBumonName,
+       LEFT(JK.KamokuCodeChar + SPACE(4), 4) + LEFT(ISNULL(JH.HojoCode, '') + SPACE(3), 3) AS JiKamokuHojoCode,
+       LEFT(AK.KamokuCodeChar + SPACE(4), 4) + LEFT(ISNULL(AH.HojoCode, '') + SPACE(3), 3) AS AiteKamokuHojoCode,
+       JK.BumonShiyoKbn AS JiBumonShiyoKbn, JK.ProjectShiyoKbn AS JiProjectShiyoKbn, AK.BumonShiyoKbn AS AiteBumonShiyoKbn,
+       AK.ProjectShiyoKbn AS AiteProjectShiyoKbn, F.FusenTitle, F.FusenText, F.FusenColorKbn,
+       CAST(10 AS int) AS Syubetsu, CAST(NULL AS decimal(15,0)) AS ZeikomiKingaku
+  FROM (SELECT O.JimushoID, O.NaibuID, O.SerialNumber, O.DeleteKbn, O.KessanKbn, O.NaibuTorihikiKbn, O.InputSortNumber, O.DenpyoNumber, O.DenpyoDate,
+               O.KariKamokuNaibuID, O.KariHojoNaibuID, O.KariBumonNaibuID, O.KariKingaku, O.KariInputKbn, O.KariZeiritsuKbn, O.KariKazeiKbn, O.KariSeikyuKbn,
+               O.KashiKamokuNaibuID, O.KashiHojoNaibuID, O.KashiBumonNaibuID, O.KashiKingaku, O.KashiInputKbn, O.KashiZeiritsuKbn, O.KashiKazeiKbn, O.KashiSeikyuKbn,
+               O.Kingaku, O.Tekiyo, O.KakuninMarkNaibuID, O.InputStyleKbn, O.ModeKbn, O.RowVersion, O.LastUpdateUserID, O.LastUpdateTime, O.TokureiName,
+               O.IsZeigakuOverWrite, O.IsZeigakuDenpyoOmit, O.IsZeinukiSeparation, O.IsMenzei, O.KariKamokuCode, O.KariHojoCode, O.KashiKamokuCode, O.KashiHojoCode,
+               LEFT(O.KariKamokuCodeChar + SPACE(4), 4) + LEFT(ISNULL(O.KariHojoCode, '') + SPACE(3), 3) AS KariKamokuHojoCode,
+               LEFT(O.KashiKamokuCodeChar + SPACE(4), 4) + LEFT(ISNULL(O.KashiHojoCode, '') + SPACE(3), 3) AS KashiKamokuHojoCode,
+               CASE WHEN O.KessanKbn = '2' THEN '1' ELSE '0' END AS KessanTsukiKbn,
+               '0' AS JiKariKashiFlg, O.KariKamokuNaibuID AS JiKamokuNaibuID, O.KariHojoNaibuID AS JiHojoNaibuID, O.KariBumonNaibuID AS JiBumonNaibuID,
+               O.KariInputKbn AS JiInputKbn, O.KariZeiritsuKbn AS JiZeiritsuKbn, O.KariKazeiKbn AS JiKazeiKbn, O.KariSeikyuKbn AS JiSeikyuKbn,
+               O.KashiKamokuNaibuID AS AiteKamokuNaibuID, O.KashiHojoNaibuID AS AiteHojoNaibuID, O.KashiBumonNaibuID AS AiteBumonNaibuID,
+               O.OutputKariKingaku AS MotoKariKingaku, CAST(0 AS decimal(15,0)) AS MotoKashiKingaku,
+               ISNULL(O.KariKariUkeShohizei, 0) + ISNULL(O.KariKariBaraiShohizei, 0) AS MotoKariShohizeiKingaku, CAST(0 AS decimal(15,0)) AS MotoKashiShohizeiKingaku
+          FROM V_ZaiShiwakeDenpyoOutput AS O
+        UNION ALL
+        SELECT O.JimushoID, O.NaibuID, O.SerialNumber, O.DeleteKbn, O.KessanKbn, O.NaibuTorihikiKbn, O.InputSortNumber, O.DenpyoNumber, O.DenpyoDate,
+               O.KariKamokuNaibuID, O.KariHojoNaibuID, O.KariBumonNaibuID, O.KariKingaku, O.KariInputKbn, O.KariZeiritsuKbn, O.KariKazeiKbn, O.KariSeikyuKbn,
+               O.KashiKamokuNaibuID, O.KashiHojoNaibuID, O.KashiBumonNaibuID, O.KashiKingaku, O.KashiInputKbn, O.KashiZeiritsuKbn, O.KashiKazeiKbn, O.KashiSeikyuKbn,
+               O.Kingaku, O.Tekiyo, O.KakuninMarkNaibuID, O.InputStyleKbn, O.ModeKbn, O.RowVersion, O.LastUpdateUserID, O.LastUpdateTime, O.TokureiName,
+               O.IsZeigakuOverWrite, O.IsZeigakuDenpyoOmit, O.IsZeinukiSeparation, O.IsMenzei, O.KariKamokuCode, O.KariHojoCode, O.KashiKamokuCode, O.KashiHojoCode,
+               LEFT(O.KariKamokuCodeChar + SPACE(4), 4) + LEFT(ISNULL(O.KariHojoCode, '') + SPACE(3), 3) AS KariKamokuHojoCode,
+               LEFT(O.KashiKamokuCodeChar + SPACE(4), 4) + LEFT(ISNULL(O.KashiHojoCode, '') + SPACE(3), 3) AS KashiKamokuHojoCode,
+               CASE WHEN O.KessanKbn = '2' THEN '1' ELSE '0' END AS KessanTsukiKbn,
+               '1', O.KashiKamokuNaibuID, O.KashiHojoNaibuID, O.KashiBumonNaibuID, O.KashiInputKbn, O.KashiZeiritsuKbn, O.KashiKazeiKbn, O.KashiSeikyuKbn,
+               O.KariKamokuNaibuID, O.KariHojoNaibuID, O.KariBumonNaibuID,
+               CAST(0 AS decimal(15,0)), O.OutputKashiKingaku, CAST(0 AS decimal(15,0)), ISNULL(O.KashiKariUkeShohizei, 0) + ISNULL(O.KashiKariBaraiShohizei, 0)
+          FROM V_ZaiShiwakeDenpyoOutput AS O) AS S
+  LEFT JOIN M_ZaiKanjoKamoku AS JK ON JK.JimushoID = S.JimushoID AND JK.NaibuID = S.NaibuID AND JK.KamokuNaibuID = S.JiKamokuNaibuID
+  LEFT JOIN M_ZaiHojoKamoku AS JH ON JH.JimushoID = S.JimushoID AND JH.NaibuID = S.NaibuID AND JH.KamokuNaibuID = S.JiKamokuNaibuID
+                              AND JH.HojoNaibuID = S.JiHojoNaibuID
+  LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS JB ON JB.JimushoID = S.JimushoID AND JB.NaibuID = S.NaibuID AND JB.BumonNaibuID = S.JiBumonNaibuID
+  LEFT JOIN M_ZaiKbnNameInfo AS JN ON JN.JimushoID = S.JimushoID AND JN.KbnNameID = 1 AND JN.KbnNameItemID = S.JiInputKbn
+  LEFT JOIN M_ZaiZeiritsu AS JZ ON JZ.JimushoID = S.JimushoID AND JZ.ZeiritsuKbn = S.JiZeiritsuKbn AND CAST(S.DenpyoDate AS datetime) BETWEEN JZ.ZeiritsuTekiyoKikanFrom AND JZ.ZeiritsuTekiyoKikanTo
+  LEFT JOIN M_ZaiKazeiKbn AS JC ON JC.JimushoID = S.JimushoID AND JC.NaibuID = S.NaibuID AND JC.KazeiKbn = S.JiKazeiKbn
+  LEFT JOIN M_ZaiKanjoKamoku AS AK ON AK.JimushoID = S.JimushoID AND AK.NaibuID = S.NaibuID AND AK.KamokuNaibuID = S.AiteKamokuNaibuID
+  LEFT JOIN M_ZaiHojoKamoku AS AH ON AH.JimushoID = S.JimushoID AND AH.NaibuID = S.NaibuID AND AH.KamokuNaibuID = S.AiteKamokuNaibuID
+                              AND AH.HojoNaibuID = S.AiteHojoNaibuID
+  LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS AB ON AB.JimushoID = S.JimushoID AND AB.NaibuID = S.NaibuID AND AB.BumonNaibuID = S.AiteBumonNaibuID
+  LEFT JOIN M_ZaiFusen AS F ON F.JimushoID = S.JimushoID AND F.NaibuID = S.NaibuID AND F.SerialNumber = S.SerialNumber
 GO
 
 GO

@@ -74,36 +74,34 @@ Public Class J02GtOutputJobTests
 
     ''' <summary>
     ''' 02-52 as 検索元帳: its search sheet is headed 摘要 and 開始残高, and the account typed (普通預金, May to May) shows
-    ''' its opening balance, April's 121,000, under 開始残高. The voucher is removed at the end.
+    ''' its opening balance, April's 121,000, under 開始残高; from April, F9 prints its ledger with the April voucher's line.
+    ''' The voucher is removed at the end.
     ''' </summary>
     <Fact>
-    Public Sub SearchLedgerShowsTheTypedAccountsOpeningBalance()
+    Public Sub SearchLedgerShowsTheOpeningBalanceAndPrintsTheAccountsLines()
         Dim headings As String = Nothing
         Dim balance As String = Nothing
-        Dim job As New BMenuJob(Function(f) False)
-        Using con As SqlConnection = Connection.Create("Pap05DB")
-            con.Open()
-            Try
-                InsertVoucher(con)
-                job.Run("mnuGtMotochoOutput", Sub(screen)
-                                                  DirectCast(screen.Controls.Find("optMotochoKino1", True).Single(), RadioButton).Checked = True
-                                                  For Each month As String In {"uclFromOutputMonth", "uclToOutputMonth"}
-                                                      DirectCast(screen.Controls.Find(month, True).Single(), ZaiFwTsukiAppointTextEditor).Value = 5
-                                                  Next
-                                                  Dim account As Control = screen.Controls.Find("uclShoriKamokuHojoCode", True).Single().Controls(1)
-                                                  BMenuJob.Type(account.Controls.Find("txtKamokuCode", True).Single(), "131")
-                                                  PMsPage01JobTests.Validated(account)
-                                                  Dim view = BMenuJob.GridView(screen.Controls.Find("shtTekiyo", True).Single())
-                                                  headings = String.Join("|", view.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.HeaderText))
-                                                  balance = CStr(view(1, 0).FormattedValue)
-                                              End Sub)
-            Finally
-                DeleteVoucher(con)
-            End Try
-        End Using
-        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Dim result = Print("mnuGtMotochoOutput", "ZaiGtMotochoOutputEdit", "uclFromOutputMonth uclToOutputMonth",
+                           Sub(screen)
+                               DirectCast(screen.Controls.Find("optMotochoKino1", True).Single(), RadioButton).Checked = True
+                               For Each month As String In {"uclFromOutputMonth", "uclToOutputMonth"}
+                                   TypeMonth(screen, month, "5")
+                               Next
+                               Dim account As Control = screen.Controls.Find("uclShoriKamokuHojoCode", True).Single().Controls(1)
+                               BMenuJob.Type(account.Controls.Find("txtKamokuCode", True).Single(), "131")
+                               PMsPage01JobTests.Validated(account)
+                               Dim view = BMenuJob.GridView(screen.Controls.Find("shtTekiyo", True).Single())
+                               headings = String.Join("|", view.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.HeaderText))
+                               balance = CStr(view(1, 0).FormattedValue)
+                               TypeMonth(screen, "uclFromOutputMonth", "4")
+                           End Sub)
+        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
         Assert.Equal("摘要|開始残高", headings)
         Assert.Equal("121,000", balance)
+        ' F9 (April to May): the ledger of 普通預金 holds the April voucher's line, 110,000 against 売上高.
+        Assert.NotNull(result.Text)
+        Assert.Contains("J02売上", result.Text)
+        Assert.Matches(New Regex("KariKingaku\(\d+\):\s+110,000"), result.Text)
     End Sub
 
     <Fact>
@@ -465,6 +463,13 @@ Public Class J02GtOutputJobTests
         combo.SelectedIndex = index
         Return True
     End Function
+
+    ''' <summary>A month typed into a month box and left, as its user does (the search ledger takes its dates when a month is left).</summary>
+    Private Shared Sub TypeMonth(ByVal screen As Form, ByVal name As String, ByVal month As String)
+        Dim box As Control = screen.Controls.Find(name, True).Single()
+        J02SwJobTests.TypeInto(box.Controls.Find("txtTsukiAppoint", True).Single(), month)
+        PMsPage01JobTests.Validated(box)
+    End Sub
 
     ''' <summary>The test's April voucher: 普通預金 110,000 to 売上高 (its 11,000 tax kept in the voucher).</summary>
     Friend Shared Sub InsertVoucher(ByVal con As SqlConnection)
