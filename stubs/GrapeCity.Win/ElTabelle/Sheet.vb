@@ -1198,6 +1198,8 @@ Namespace GrapeCity.Win.ElTabelle
 
         ''' <summary>Does what a key would do</summary>
         Public Sub KeyAction(ByVal action As KeyAction)
+            ' Return from a LeaveCell handler (048's AllLeaveCell) ends the edit only: the cell's move is already under way
+            If action = ElTabelle.KeyAction.Return AndAlso m_InLeaveCell Then action = ElTabelle.KeyAction.EndEdit
             Select Case action
                 Case ElTabelle.KeyAction.NextRow : MoveBy(1, 0, False)
                 Case ElTabelle.KeyAction.PreviousRow : MoveBy(-1, 0, False)

@@ -116,21 +116,32 @@ Public Class M3CfChoseiKamokuInputTests
     ''' <summary>
     ''' 詳細設定 (F5) of 08-42 on an account of kind 集計 and on one of kind 引用: the detail dialog's list is headed
     ''' 加減, 調整入力区分, 調整科目 with its first row 加算; the quoting list opens without an error, headed 識別, 科目コード,
-    ''' 科目名, 補助コード, 補助科目名, 引用, its first row 勘定 and 増減差額.
+    ''' 科目名, 補助コード, 補助科目名, 引用, its first row 勘定 and 増減差額; with the cash-flow accounts made (as the
+    ''' period setting makes them), 131 typed into its 科目コード with Enter shows 普通預金 as its 科目名.
     ''' </summary>
     <Fact>
     Public Sub DetailSettingsListsAreHeadedAndStartTheirFirstRow()
+        Dim context = Program.CreateMenu().UserContext
         Dim shown As New List(Of String)()
         Dim job As New BMenuJob(Function(f)
                                     If f.Name <> "frmZaiCfChoseiKamokuShosaiSettei" Then Return False
                                     Dim view = BMenuJob.GridView(f.Controls.Find("shtKamokuList", True).Single())
                                     shown.Add(String.Join("|", view.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText & "=" & CStr(view(c.Index, 0).FormattedValue))))
+                                    If shown.Count = 2 Then
+                                        Dim sheet = DirectCast(f.Controls.Find("shtKamokuList", True).Single(), JalnorexSheetEx)
+                                        BMenuJob.Click(sheet, 1, 0)
+                                        sheet.EditState = True
+                                        BMenuJob.Type(view.EditingControl, "131")
+                                        U2AcrossScreensTests.KeyToFocused(f, Keys.Enter)
+                                        shown.Add(CStr(view(1, 0).FormattedValue) & "=" & CStr(view(2, 0).FormattedValue))
+                                    End If
                                     BMenuJob.Press(f, 12)
                                     Return True
                                 End Function)
         Try
             Db.Exec("INSERT INTO M_ZaiCFChoseiKamoku (JimushoID, NaibuID, ChoseiInputKbn, ChoseiKamokuNaibuID, DisplayOrder, ChoseiKamokuCode, ChoseiKamokuName, ChoseiKamokuKbn, DeleteKahiKbn, Biko, Kingaku) VALUES ('0001', 1, '01', 9843, 98, '0098', N'M3集計科目', '2', 1, '', 0)")
             Db.Exec("INSERT INTO M_ZaiCFChoseiKamoku (JimushoID, NaibuID, ChoseiInputKbn, ChoseiKamokuNaibuID, DisplayOrder, ChoseiKamokuCode, ChoseiKamokuName, ChoseiKamokuKbn, DeleteKahiKbn, Biko, Kingaku) VALUES ('0001', 1, '01', 9844, 99, '0099', N'M3引用科目', '0', 1, '', 0)")
+            Call New Jalnorex.Ixvorio.Zai.Cf.DataAccess.ZaiCfCfKanjoKamokuDac().InsertInfoFromKanjoKamoku(context)
             CCfCashFlowOn.Run("1", Sub() job.Run("mnuCfChoseiKamokuInput", Sub(screen)
                                                                                 Dim sheet = DirectCast(screen.Controls.Find("shtChoseiKamokuList", True).Single(), JalnorexSheetEx)
                                                                                 For Each code As String In {"0098", "0099"}
@@ -142,11 +153,13 @@ Public Class M3CfChoseiKamokuInputTests
                                                                             End Sub))
         Finally
             Db.Exec("DELETE FROM M_ZaiCFChoseiKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChoseiKamokuNaibuID IN (9843, 9844)")
+            Db.Exec("DELETE FROM M_ZaiCFChoseiKamokuInyoSettei WHERE JimushoID = '0001' AND NaibuID = 1 AND ChoseiKamokuNaibuID = 9844")
+            Call New ZaiCFKanjoKamokuDac().DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID)
         End Try
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
         Assert.Empty(job.Messages)
         Assert.Equal({"加減=加算|調整入力区分=|=|調整科目=|=",
-                      "識別=勘定|科目コード=|科目名=|補助コード=|補助科目名=|引用=増減差額"}, shown.ToArray())
+                      "識別=勘定|科目コード=|科目名=|補助コード=|補助科目名=|引用=増減差額", "131=普通預金"}, shown.ToArray())
     End Sub
 
 End Class
