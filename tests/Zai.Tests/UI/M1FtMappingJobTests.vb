@@ -3,9 +3,9 @@ Imports GrapeCity.Win.ElTabelle
 ''' <summary>
 ''' The own-account mapping jobs of the fintech and shared-import menus (068 frmZaiFtSharedMappingJiKamoku, opened by
 ''' each job's &lt;MenuID&gt;_Click with the service and data class it hands over), behind the VerR06 licence and, for the
-''' receipt ones, the receipt contract: opened as the menu opens them once the check has passed. 現金 (111) is typed
-''' into the default row, F10 checks and saves it and closes the screen; the row is stored for the job's service and
-''' data class, and the job opened again shows it. The stored rows are taken away at the end.
+''' receipt ones, the receipt contract: opened as the menu opens them once the check has passed. The account cell is
+''' in view under its heading 科目・補助・部門; 現金 (111) is typed into the default row, F10 checks and saves it and
+''' closes the screen; the row is stored for the job's service and data class, and the job opened again shows it. The stored rows are taken away at the end.
 ''' </summary>
 <Collection("Database")>
 Public Class M1FtMappingJobTests
@@ -26,11 +26,18 @@ Public Class M1FtMappingJobTests
     Public Sub TheAccountTypedIntoTheDefaultRowIsSavedAndShownAgain(menuID As String, serviceType As String, dataClass As String)
         Dim stored As List(Of String) = Nothing
         Dim shownAgain As String = Nothing
+        Dim heading As String = Nothing
+        Dim inView As Boolean = False
         Dim job As New BMenuJob(Function(f) False)
         Try
             job.Run(menuID,
                     Sub(screen)
-                        FtScreen.TypeCell(FtScreen.Find(Of MultiRowSheet)(screen, "dgdMapping"), 0, "KamokuCode", "111")
+                        Dim sheet As MultiRowSheet = FtScreen.Find(Of MultiRowSheet)(screen, "dgdMapping")
+                        Dim view As DataGridView = sheet.Controls.OfType(Of DataGridView)().Single()
+                        Dim column As Integer = sheet.Template.Cells.GetIndex("KamokuCode").X
+                        heading = view.Columns(column).HeaderText
+                        inView = view.GetColumnDisplayRectangle(column, True).Width = view.Columns(column).Width
+                        FtScreen.TypeCell(sheet, 0, "KamokuCode", "111")
                         BMenuJob.Press(screen, 10)
                         stored = FtScreen.Rows("SELECT KamokuType, DataClass, Renban, KamokuNaibuID FROM M_ZaiSharedImportMapping WHERE JimushoID = '0001' AND NaibuID = 1 AND ServiceType = @p0", serviceType)
                         Dim again As Form = job.OpenBehindCheck(menuID)
@@ -43,6 +50,8 @@ Public Class M1FtMappingJobTests
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
         Assert.Equal({"0|" & dataClass & "|0|1"}, stored)
         Assert.Equal("現金", shownAgain)
+        Assert.Equal("科目・補助・部門", heading)
+        Assert.True(inView, "the account cell is out of view")
     End Sub
 
 End Class
