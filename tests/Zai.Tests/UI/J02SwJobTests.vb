@@ -194,7 +194,6 @@ Public Class J02SwJobTests
         Dim hojo As String = Nothing, bumon As String = Nothing, keys As String = Nothing, code As String = Nothing
         Dim settings As Object()() = {({"M_ZaiBasicInfo", "HojoGuideDispKbn", 1}), ({"M_ZaiBasicInfo", "BumonGuideDispKbn", 1}), ({"M_ZaiBasicInfo", "TekiyoGuideDispKbn", 1}), ({"M_ZaiBasicInfo", "BumonKanriShiyoKbn", 1})}
         Db.Exec("UPDATE M_ZaiKanjoKamoku SET HojoShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 2")
-        Db.Exec("UPDATE M_ZaiKanjoKamoku SET BumonShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 5")
         Db.Exec("INSERT INTO M_ZaiHojoKamoku (JimushoID, NaibuID, KamokuNaibuID, HojoCode, HojoNaibuID, HojoName, HyojiName, Furigana, KazeiKbn, DeleteKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 2, '001', 9082, @p0, @p0, @p1, 0, 0, 'zai01', '2026-04-01')", "あさひ銀行", "ｱｻﾋ")
         Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 9082, '101', @p0, '', '0', '0', '0', '0', 1)", "本社")
         Db.Exec("INSERT INTO M_ZaiTekiyoKey (JimushoID, NaibuID, KeyTekiyoNaibuID, KeyTekiyoKey, KeyTekiyoNumber, UseCount, Furigana, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 9082, @p0, 1, 0, @p0, 'zai01', '2026-04-01')", "ｶﾞｽ")
@@ -228,7 +227,6 @@ Public Class J02SwJobTests
             Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = 9082")
             Db.Exec("DELETE FROM M_ZaiHojoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND HojoNaibuID = 9082")
             Db.Exec("UPDATE M_ZaiKanjoKamoku SET HojoShiyoKbn = 0 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 2")
-            Db.Exec("UPDATE M_ZaiKanjoKamoku SET BumonShiyoKbn = 0 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 5")
             Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND DenpyoNumber = 82")
             Db.Exec("DELETE FROM T_FwkExclusion WHERE JimushoID = '0001' AND NaibuID = 1 AND DetailesFuncID = 'ZaiF'")
         End Try
