@@ -246,34 +246,12 @@ Public Class J02SwJobTests
     ''' </summary>
     <Fact>
     Public Sub DictionaryGuideListsItsEntriesAndQuotesTheChosenOne()
-        Dim entries As String = Nothing, lines As String = Nothing, quoted As String = Nothing
-        Db.Exec("INSERT INTO M_ZaiShiwakeJisho (JimushoID, NaibuID, EntryStyleKbn, JishoID, JishoCode, TorihikiTekiyoName, TorihikiTekiyoNameFurigana, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 9083, '5', @p0, @p1, 'zai01', '2026-04-01')", "売上入金", "ｳﾘｱｹﾞ")
-        Db.Exec("INSERT INTO M_ZaiShiwakeJishoMeisai (JimushoID, NaibuID, JishoID, MeisaiID, KariKamokuNaibuID, KashiKamokuNaibuID, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, Kingaku, Tekiyo, KariSeikyuKbn, KashiSeikyuKbn, ShohizeiKingaku, TokureiName, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 9083, 1, 2, 5, '0', '0', 0, '1', '5', 10, 110000, @p0, '2', '2', 10000, '', 'zai01', '2026-04-01')", "商品売上")
-        Dim job As New BMenuJob(Function(f) False)
-        Try
-            ClientSettings.Run({({"M_ZaiBasicInfo", "ShiwakeJishoKbn", 1})}, Sub()
-                                                                                  job.Run("mnuSwShiwakeInput", Sub(screen)
-                                                                                                                   Dim selector = screen.Controls.Find("GetsujiSelector1", True).Single()
-                                                                                                                   If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then
-                                                                                                                       ClickMonth(screen.Controls.Find("Button1", True).Single())
-                                                                                                                   End If
-                                                                                                                   Keyboard(screen, "83~")
-                                                                                                                   BMenuJob.Press(screen, 2, True)
-                                                                                                                   entries = GuideFirstRow(screen, "shtShiwakeJisho")
-                                                                                                                   lines = GuideFirstRow(screen, "shtShiwakeJishoMeisai")
-                                                                                                                   DoubleClickShown(screen, "shtShiwakeJisho", "売上入金")
-                                                                                                                   quoted = String.Join(" ", {"uclKariKamokuCode", "uclKashiKamokuCode", "txtKingaku"}.Select(Function(n) screen.Controls.Find(n, True).Single().Text))
-                                                                                                                   screen.Close()
-                                                                                                                   Application.DoEvents()
-                                                                                                               End Sub)
-                                                                              End Sub)
-        Finally
-            Db.Exec("DELETE FROM M_ZaiShiwakeJishoMeisai WHERE JimushoID = '0001' AND NaibuID = 1 AND JishoID = 9083")
-            Db.Exec("DELETE FROM M_ZaiShiwakeJisho WHERE JimushoID = '0001' AND NaibuID = 1 AND JishoID = 9083")
-            Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND DenpyoNumber = 83")
-            Db.Exec("DELETE FROM T_FwkExclusion WHERE JimushoID = '0001' AND NaibuID = 1 AND DetailesFuncID = 'ZaiF'")
-        End Try
-        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Dim entries As String = Nothing, lines As String = Nothing
+        Dim quoted As String = QuoteFromDictionary(83, Sub(screen)
+                                                            entries = GuideFirstRow(screen, "shtShiwakeJisho")
+                                                            lines = GuideFirstRow(screen, "shtShiwakeJishoMeisai")
+                                                            DoubleClickShown(screen, "shtShiwakeJisho", "売上入金")
+                                                        End Sub)
         Assert.Equal("すべて=5,は=売上入金", entries)
         Assert.Equal("借方科目=普通預金,貸方科目=売上高,摘要=商品売上", lines)
         Assert.Equal("131 511 110,000", quoted)
@@ -286,9 +264,19 @@ Public Class J02SwJobTests
     ''' </summary>
     <Fact>
     Public Sub ADictionaryCodeTypedQuotesItsEntry()
+        Assert.Equal("131 511 110,000", QuoteFromDictionary(84, Sub(screen) Keyboard(screen, "5~")))
+    End Sub
+
+    ''' <summary>
+    ''' Opens 02-31 with the dictionary in use and the entry 5 売上入金 (131 to 511, 110,000, 商品売上), types the voucher number,
+    ''' presses 辞書呼出 (Shift+F2), lets <paramref name="choose"/> pick the entry and returns the input area's debit, credit and
+    ''' amount; the entry and the voucher are removed again.
+    ''' </summary>
+    Private Shared Function QuoteFromDictionary(ByVal voucher As Integer, ByVal choose As Action(Of Form)) As String
         Dim quoted As String = Nothing
-        Db.Exec("INSERT INTO M_ZaiShiwakeJisho (JimushoID, NaibuID, EntryStyleKbn, JishoID, JishoCode, TorihikiTekiyoName, TorihikiTekiyoNameFurigana, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', 9084, '5', @p0, @p1, 'zai01', '2026-04-01')", "売上入金", "ｳﾘｱｹﾞ")
-        Db.Exec("INSERT INTO M_ZaiShiwakeJishoMeisai (JimushoID, NaibuID, JishoID, MeisaiID, KariKamokuNaibuID, KashiKamokuNaibuID, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, Kingaku, Tekiyo, KariSeikyuKbn, KashiSeikyuKbn, ShohizeiKingaku, TokureiName, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, 9084, 1, 2, 5, '0', '0', 0, '1', '5', 10, 110000, @p0, '2', '2', 10000, '', 'zai01', '2026-04-01')", "商品売上")
+        Dim jishoID As Integer = 9000 + voucher
+        Db.Exec("INSERT INTO M_ZaiShiwakeJisho (JimushoID, NaibuID, EntryStyleKbn, JishoID, JishoCode, TorihikiTekiyoName, TorihikiTekiyoNameFurigana, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, '0', @p0, '5', @p1, @p2, 'zai01', '2026-04-01')", jishoID, "売上入金", "ｳﾘｱｹﾞ")
+        Db.Exec("INSERT INTO M_ZaiShiwakeJishoMeisai (JimushoID, NaibuID, JishoID, MeisaiID, KariKamokuNaibuID, KashiKamokuNaibuID, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, Kingaku, Tekiyo, KariSeikyuKbn, KashiSeikyuKbn, ShohizeiKingaku, TokureiName, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, @p0, 1, 2, 5, '0', '0', 0, '1', '5', 10, 110000, @p1, '2', '2', 10000, '', 'zai01', '2026-04-01')", jishoID, "商品売上")
         Dim job As New BMenuJob(Function(f) False)
         Try
             ClientSettings.Run({({"M_ZaiBasicInfo", "ShiwakeJishoKbn", 1})}, Sub()
@@ -297,23 +285,23 @@ Public Class J02SwJobTests
                                                                                                                    If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then
                                                                                                                        ClickMonth(screen.Controls.Find("Button1", True).Single())
                                                                                                                    End If
-                                                                                                                   Keyboard(screen, "84~")
+                                                                                                                   Keyboard(screen, voucher & "~")
                                                                                                                    BMenuJob.Press(screen, 2, True)
-                                                                                                                   Keyboard(screen, "5~")
+                                                                                                                   choose(screen)
                                                                                                                    quoted = String.Join(" ", {"uclKariKamokuCode", "uclKashiKamokuCode", "txtKingaku"}.Select(Function(n) screen.Controls.Find(n, True).Single().Text))
                                                                                                                    screen.Close()
                                                                                                                    Application.DoEvents()
                                                                                                                End Sub)
                                                                               End Sub)
         Finally
-            Db.Exec("DELETE FROM M_ZaiShiwakeJishoMeisai WHERE JimushoID = '0001' AND NaibuID = 1 AND JishoID = 9084")
-            Db.Exec("DELETE FROM M_ZaiShiwakeJisho WHERE JimushoID = '0001' AND NaibuID = 1 AND JishoID = 9084")
-            Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND DenpyoNumber = 84")
+            Db.Exec("DELETE FROM M_ZaiShiwakeJishoMeisai WHERE JimushoID = '0001' AND NaibuID = 1 AND JishoID = @p0", jishoID)
+            Db.Exec("DELETE FROM M_ZaiShiwakeJisho WHERE JimushoID = '0001' AND NaibuID = 1 AND JishoID = @p0", jishoID)
+            Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND DenpyoNumber = @p0", voucher)
             Db.Exec("DELETE FROM T_FwkExclusion WHERE JimushoID = '0001' AND NaibuID = 1 AND DetailesFuncID = 'ZaiF'")
         End Try
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
-        Assert.Equal("131 511 110,000", quoted)
-    End Sub
+        Return quoted
+    End Function
 
     ''' <summary>
     ''' 02-31 with the summary guide switched on and a summary of 売上高 (the test's own): a voucher typed key by key (No. 79,

@@ -26,15 +26,7 @@ Public Class M1FtBankFileDataImportJobTests
         Dim saved As List(Of String) = Nothing
         Dim job As New BMenuJob(Function(f)
                                     If FtScreen.IsFileDialog(f) Then Return listed.Count = 0 AndAlso FtScreen.OpenFile(f, csv)
-                                    If f.Name <> "frmZaiFtMappingBankFileAccountInput" Then Return False
-                                    Dim sheet As MultiRowSheet = FtScreen.Find(Of MultiRowSheet)(f, "dgdAccountMapping")
-                                    sheet.Focus()
-                                    sheet.ActivePosition = New MPosition(0, 1, 0)
-                                    Application.DoEvents()
-                                    FtScreen.PickFromGuide("131")
-                                    f.Controls.Find("uclGenkinKamokuHojo", True).Single().Controls.Find("txtKamokuCode", True).Last().Text = "111"
-                                    BMenuJob.Press(f, 10)
-                                    Return True
+                                    Return f.Name = "frmZaiFtMappingBankFileAccountInput" AndAlso MapTheAccount(f)
                                 End Function)
         FintechStandIn.WithContract(False, True, False,
             Sub()
@@ -79,15 +71,7 @@ Public Class M1FtBankFileDataImportJobTests
                                                             Select(Function(c) c.HeaderText & "=" & CStr(view(c.Index, 0).FormattedValue) & "/" & CStr(view(c.Index, 1).FormattedValue)))
                                         Return False
                                     End If
-                                    If f.Name <> "frmZaiFtMappingBankFileAccountInput" Then Return False
-                                    Dim sheet As MultiRowSheet = FtScreen.Find(Of MultiRowSheet)(f, "dgdAccountMapping")
-                                    sheet.Focus()
-                                    sheet.ActivePosition = New MPosition(0, 1, 0)
-                                    Application.DoEvents()
-                                    FtScreen.PickFromGuide("131")
-                                    f.Controls.Find("uclGenkinKamokuHojo", True).Single().Controls.Find("txtKamokuCode", True).Last().Text = "111"
-                                    BMenuJob.Press(f, 10)
-                                    Return True
+                                    Return f.Name = "frmZaiFtMappingBankFileAccountInput" AndAlso MapTheAccount(f)
                                 End Function)
         FintechStandIn.WithContract(False, True, False,
             Sub()
@@ -138,5 +122,17 @@ Public Class M1FtBankFileDataImportJobTests
         FtScreen.Sql("UPDATE M_ZaiFintechInfo SET BankFileGenkinKamokuNaibuID = NULL, BankFileGenkinHojoNaibuID = NULL, BankFileAiteKamoku = '' WHERE JimushoID = '0001' AND NaibuID = 1")
         File.Delete(csv)
     End Sub
+
+    ''' <summary>The account mapping asked for on the first import: the bank's account 131, cash 111, F10.</summary>
+    Private Shared Function MapTheAccount(f As Form) As Boolean
+        Dim sheet As MultiRowSheet = FtScreen.Find(Of MultiRowSheet)(f, "dgdAccountMapping")
+        sheet.Focus()
+        sheet.ActivePosition = New MPosition(0, 1, 0)
+        Application.DoEvents()
+        FtScreen.PickFromGuide("131")
+        f.Controls.Find("uclGenkinKamokuHojo", True).Single().Controls.Find("txtKamokuCode", True).Last().Text = "111"
+        BMenuJob.Press(f, 10)
+        Return True
+    End Function
 
 End Class
