@@ -138,10 +138,12 @@ Public Class M3CfChoseiKamokuInputTests
                                     BMenuJob.Press(f, 12)
                                     Return True
                                 End Function)
+        ' The cash-flow accounts, unless an earlier test's period setting has made them already
+        Dim made As Boolean = CInt(Db.Scalar("SELECT COUNT(*) FROM M_ZaiCFKanjoKamoku WHERE JimushoID = '0001' AND NaibuID = 1")) = 0
         Try
             Db.Exec("INSERT INTO M_ZaiCFChoseiKamoku (JimushoID, NaibuID, ChoseiInputKbn, ChoseiKamokuNaibuID, DisplayOrder, ChoseiKamokuCode, ChoseiKamokuName, ChoseiKamokuKbn, DeleteKahiKbn, Biko, Kingaku) VALUES ('0001', 1, '01', 9843, 98, '0098', N'M3集計科目', '2', 1, '', 0)")
             Db.Exec("INSERT INTO M_ZaiCFChoseiKamoku (JimushoID, NaibuID, ChoseiInputKbn, ChoseiKamokuNaibuID, DisplayOrder, ChoseiKamokuCode, ChoseiKamokuName, ChoseiKamokuKbn, DeleteKahiKbn, Biko, Kingaku) VALUES ('0001', 1, '01', 9844, 99, '0099', N'M3引用科目', '0', 1, '', 0)")
-            Call New Jalnorex.Ixvorio.Zai.Cf.DataAccess.ZaiCfCfKanjoKamokuDac().InsertInfoFromKanjoKamoku(context)
+            If made Then Call New Jalnorex.Ixvorio.Zai.Cf.DataAccess.ZaiCfCfKanjoKamokuDac().InsertInfoFromKanjoKamoku(context)
             CCfCashFlowOn.Run("1", Sub() job.Run("mnuCfChoseiKamokuInput", Sub(screen)
                                                                                 Dim sheet = DirectCast(screen.Controls.Find("shtChoseiKamokuList", True).Single(), JalnorexSheetEx)
                                                                                 For Each code As String In {"0098", "0099"}
@@ -154,7 +156,7 @@ Public Class M3CfChoseiKamokuInputTests
         Finally
             Db.Exec("DELETE FROM M_ZaiCFChoseiKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChoseiKamokuNaibuID IN (9843, 9844)")
             Db.Exec("DELETE FROM M_ZaiCFChoseiKamokuInyoSettei WHERE JimushoID = '0001' AND NaibuID = 1 AND ChoseiKamokuNaibuID = 9844")
-            Call New ZaiCFKanjoKamokuDac().DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID)
+            If made Then Call New ZaiCFKanjoKamokuDac().DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID)
         End Try
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
         Assert.Empty(job.Messages)
