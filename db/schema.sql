@@ -5282,7 +5282,7 @@ GO
 -- V_ZaiMotochoShiwakeDenpyo: the vouchers as the search ledger reads them (024 ZaiFw2VMotochoShiwakeDenpyoDac for 046
 -- ZaiGtSearchMotochoLogic, 007 VZaiMotochoShiwakeDenpyoDac): a view here, over V_ZaiShiwakeDenpyoOutput, so a voucher that keeps
 -- its outside tax stands as its rows there (IsZeinukiSeparation, IsMenzei, each side's codes, the posted amounts). Each row stands
--- once per side as the ledger of that side's account sees it: JiKariKashiFlg '0' the debit side (Ji = Kari, Aite = Kashi, its
+-- once per side (K.Side) as the ledger of that side's account sees it: JiKariKashiFlg '0' the debit side (Ji = Kari, Aite = Kashi, its
 -- posted amount in MotoKariKingaku), '1' the credit side (Ji = Kashi, Aite = Kari, in MotoKashiKingaku); MotoKari/KashiShohizeiKingaku
 -- the own side's tax. The own and counter side's account code/char/display name/sub-account use, sub-account code/display name,
 -- department code/name and department/project use come from those masters, the voucher's sticky note (title, text, colour) from
@@ -5312,25 +5312,22 @@ SELECT S.*,
                LEFT(O.KariKamokuCodeChar + SPACE(4), 4) + LEFT(ISNULL(O.KariHojoCode, '') + SPACE(3), 3) AS KariKamokuHojoCode,
                LEFT(O.KashiKamokuCodeChar + SPACE(4), 4) + LEFT(ISNULL(O.KashiHojoCode, '') + SPACE(3), 3) AS KashiKamokuHojoCode,
                CASE WHEN O.KessanKbn = '2' THEN '1' ELSE '0' END AS KessanTsukiKbn,
-               '0' AS JiKariKashiFlg, O.KariKamokuNaibuID AS JiKamokuNaibuID, O.KariHojoNaibuID AS JiHojoNaibuID, O.KariBumonNaibuID AS JiBumonNaibuID,
-               O.KariInputKbn AS JiInputKbn, O.KariZeiritsuKbn AS JiZeiritsuKbn, O.KariKazeiKbn AS JiKazeiKbn, O.KariSeikyuKbn AS JiSeikyuKbn,
-               O.KashiKamokuNaibuID AS AiteKamokuNaibuID, O.KashiHojoNaibuID AS AiteHojoNaibuID, O.KashiBumonNaibuID AS AiteBumonNaibuID,
-               O.OutputKariKingaku AS MotoKariKingaku, CAST(0 AS decimal(15,0)) AS MotoKashiKingaku,
-               ISNULL(O.KariKariUkeShohizei, 0) + ISNULL(O.KariKariBaraiShohizei, 0) AS MotoKariShohizeiKingaku, CAST(0 AS decimal(15,0)) AS MotoKashiShohizeiKingaku
-          FROM V_ZaiShiwakeDenpyoOutput AS O
-        UNION ALL
-        SELECT O.JimushoID, O.NaibuID, O.SerialNumber, O.DeleteKbn, O.KessanKbn, O.NaibuTorihikiKbn, O.InputSortNumber, O.DenpyoNumber, O.DenpyoDate,
-               O.KariKamokuNaibuID, O.KariHojoNaibuID, O.KariBumonNaibuID, O.KariKingaku, O.KariInputKbn, O.KariZeiritsuKbn, O.KariKazeiKbn, O.KariSeikyuKbn,
-               O.KashiKamokuNaibuID, O.KashiHojoNaibuID, O.KashiBumonNaibuID, O.KashiKingaku, O.KashiInputKbn, O.KashiZeiritsuKbn, O.KashiKazeiKbn, O.KashiSeikyuKbn,
-               O.Kingaku, O.Tekiyo, O.KakuninMarkNaibuID, O.InputStyleKbn, O.ModeKbn, O.RowVersion, O.LastUpdateUserID, O.LastUpdateTime, O.TokureiName,
-               O.IsZeigakuOverWrite, O.IsZeigakuDenpyoOmit, O.IsZeinukiSeparation, O.IsMenzei, O.KariKamokuCode, O.KariHojoCode, O.KashiKamokuCode, O.KashiHojoCode,
-               LEFT(O.KariKamokuCodeChar + SPACE(4), 4) + LEFT(ISNULL(O.KariHojoCode, '') + SPACE(3), 3) AS KariKamokuHojoCode,
-               LEFT(O.KashiKamokuCodeChar + SPACE(4), 4) + LEFT(ISNULL(O.KashiHojoCode, '') + SPACE(3), 3) AS KashiKamokuHojoCode,
-               CASE WHEN O.KessanKbn = '2' THEN '1' ELSE '0' END AS KessanTsukiKbn,
-               '1', O.KashiKamokuNaibuID, O.KashiHojoNaibuID, O.KashiBumonNaibuID, O.KashiInputKbn, O.KashiZeiritsuKbn, O.KashiKazeiKbn, O.KashiSeikyuKbn,
-               O.KariKamokuNaibuID, O.KariHojoNaibuID, O.KariBumonNaibuID,
-               CAST(0 AS decimal(15,0)), O.OutputKashiKingaku, CAST(0 AS decimal(15,0)), ISNULL(O.KashiKariUkeShohizei, 0) + ISNULL(O.KashiKariBaraiShohizei, 0)
-          FROM V_ZaiShiwakeDenpyoOutput AS O) AS S
+               K.Side AS JiKariKashiFlg,
+               CASE K.Side WHEN '0' THEN O.KariKamokuNaibuID ELSE O.KashiKamokuNaibuID END AS JiKamokuNaibuID,
+               CASE K.Side WHEN '0' THEN O.KariHojoNaibuID ELSE O.KashiHojoNaibuID END AS JiHojoNaibuID,
+               CASE K.Side WHEN '0' THEN O.KariBumonNaibuID ELSE O.KashiBumonNaibuID END AS JiBumonNaibuID,
+               CASE K.Side WHEN '0' THEN O.KariInputKbn ELSE O.KashiInputKbn END AS JiInputKbn,
+               CASE K.Side WHEN '0' THEN O.KariZeiritsuKbn ELSE O.KashiZeiritsuKbn END AS JiZeiritsuKbn,
+               CASE K.Side WHEN '0' THEN O.KariKazeiKbn ELSE O.KashiKazeiKbn END AS JiKazeiKbn,
+               CASE K.Side WHEN '0' THEN O.KariSeikyuKbn ELSE O.KashiSeikyuKbn END AS JiSeikyuKbn,
+               CASE K.Side WHEN '0' THEN O.KashiKamokuNaibuID ELSE O.KariKamokuNaibuID END AS AiteKamokuNaibuID,
+               CASE K.Side WHEN '0' THEN O.KashiHojoNaibuID ELSE O.KariHojoNaibuID END AS AiteHojoNaibuID,
+               CASE K.Side WHEN '0' THEN O.KashiBumonNaibuID ELSE O.KariBumonNaibuID END AS AiteBumonNaibuID,
+               CASE K.Side WHEN '0' THEN O.OutputKariKingaku ELSE CAST(0 AS decimal(15,0)) END AS MotoKariKingaku,
+               CASE K.Side WHEN '0' THEN CAST(0 AS decimal(15,0)) ELSE O.OutputKashiKingaku END AS MotoKashiKingaku,
+               CASE K.Side WHEN '0' THEN ISNULL(O.KariKariUkeShohizei, 0) + ISNULL(O.KariKariBaraiShohizei, 0) ELSE CAST(0 AS decimal(15,0)) END AS MotoKariShohizeiKingaku,
+               CASE K.Side WHEN '0' THEN CAST(0 AS decimal(15,0)) ELSE ISNULL(O.KashiKariUkeShohizei, 0) + ISNULL(O.KashiKariBaraiShohizei, 0) END AS MotoKashiShohizeiKingaku
+          FROM V_ZaiShiwakeDenpyoOutput AS O CROSS JOIN (SELECT '0' AS Side UNION ALL SELECT '1') AS K) AS S
   LEFT JOIN M_ZaiKanjoKamoku AS JK ON JK.JimushoID = S.JimushoID AND JK.NaibuID = S.NaibuID AND JK.KamokuNaibuID = S.JiKamokuNaibuID
   LEFT JOIN M_ZaiHojoKamoku AS JH ON JH.JimushoID = S.JimushoID AND JH.NaibuID = S.NaibuID AND JH.KamokuNaibuID = S.JiKamokuNaibuID
                               AND JH.HojoNaibuID = S.JiHojoNaibuID
