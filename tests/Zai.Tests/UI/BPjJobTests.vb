@@ -159,28 +159,7 @@ Public Class BPjJobTests
     <Fact>
     Public Sub HaifugakuOutputPrintsTheAllocatedPurchaseOnItsLine()
         Dim job As New BMenuJob(Function(f) False)
-        Dim reports As String() = Nothing
-        WithProject(False, Sub()
-                               Try
-                                   Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, @p0, 'B63', N'B63間接費', '', '6', '0', '0', '0', 1)", KansetsuhiNaibuID)
-                                   ' The rate is the test's own setup: no screen writes M_ZaiProjectHaifuRitsu (031's year-end transfer,
-                                   ' ZaiTransferLogic.UpdateZaiProjectHaifuRitsu, only carries next year's rates over, and nothing starts it).
-                                   Db.Exec("INSERT INTO M_ZaiProjectHaifuRitsu (JimushoID, NaibuID, KiKbn, KansetsuhiNaibuID, BumonNaibuID, Tsukisu, HaifuRitsu, HaifuRitsuKessanNashi, HasuFutan, HasuFutanKessanNashi, HaifuKijunGaku, HaifuKijunGakuKessanNashi) VALUES ('0001', 1, '1', @p0, @p1, 1, 1, 1, 0, 0, 0, 0)", KansetsuhiNaibuID, BumonNaibuID)
-                                   Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 25, @p2, 8800, 1, 8800, 8800)",
-                                           SerialNumber + 1, New Date(2026, 4, 25), KansetsuhiNaibuID)
-                                   reports = Printed.Reports("ZaiPjHaifugakuOutputEdit", Sub()
-                                                                                             job.Run("mnuPjKeisan", Sub(screen) BMenuJob.Press(screen, 10), behindCheck:=True)
-                                                                                             job.Run("mnuPjHaifugakuOutput", Sub(screen) PrintApril(screen), behindCheck:=True)
-                                                                                         End Sub)
-                               Finally
-                                   Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber + 1)
-                                   Db.Exec("DELETE FROM M_ZaiProjectHaifuHassei WHERE JimushoID = '0001' AND NaibuID = 1 AND KansetsuhiNaibuID = @p0", KansetsuhiNaibuID)
-                                   Db.Exec("DELETE FROM M_ZaiProjectHaifuRitsu WHERE JimushoID = '0001' AND NaibuID = 1 AND KansetsuhiNaibuID = @p0", KansetsuhiNaibuID)
-                                   For Each table As String In {"M_ZaiProjectKamokuZandaka", "M_ZaiBumonKamokuZandaka", "M_CmmZaiKomonsakiBumonInfo"}
-                                       Db.Exec("DELETE FROM " & table & " WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", KansetsuhiNaibuID)
-                                   Next
-                               End Try
-                           End Sub)
+        Dim reports As String() = PrintIndirectCostAllocation(job, True)
         Assert.Empty(job.Errors)
         Dim text As String = Assert.Single(reports)
         Assert.Matches(" PjCode1: B63", text)
@@ -190,6 +169,29 @@ Public Class BPjJobTests
         Assert.Matches(New System.Text.RegularExpressions.Regex(" Kingaku1\(1\): +8,800\r?$", System.Text.RegularExpressions.RegexOptions.Multiline), text)
         Assert.Matches(New System.Text.RegularExpressions.Regex(" Haifuritsu2: 100\r?$", System.Text.RegularExpressions.RegexOptions.Multiline), text)
         Assert.Matches(New System.Text.RegularExpressions.Regex(" Kingaku2\(1\): +8,800\r?$", System.Text.RegularExpressions.RegexOptions.Multiline), text)
+    End Sub
+
+    ''' <summary>The allocation sheet (frmZaiPjHaifugakuOutput) printed while the April purchase of the indirect-cost
+    ''' department B63 has no rate to any project: before it prints, its warning list (frmZaiFwKansetsuhiWarningList) says
+    ''' 未配賦の間接費があります。 and under it B63, its name, period and month in columns that fit the list; いいえ stops the print.</summary>
+    <Fact>
+    Public Sub HaifugakuOutputWarnsOfTheUnallocatedIndirectCost()
+        Dim shown As New List(Of String)()
+        Dim job As New BMenuJob(Function(f)
+                                    Dim warning = TryCast(f, frmZaiFwKansetsuhiWarningList)
+                                    If warning Is Nothing Then Return False
+                                    Dim view As DataGridView = BMenuJob.GridView(warning.Controls.Find("shtWarningList", True).Single())
+                                    ' Each row as the list shows it: the cells of the columns within its width.
+                                    For row As Integer = 0 To view.RowCount - 1
+                                        shown.Add(String.Join("|", view.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible AndAlso view.GetColumnDisplayRectangle(c.Index, False).Right <= view.DisplayRectangle.Width).Select(Function(c) Convert.ToString(view(c.Index, row).FormattedValue).Trim())))
+                                    Next
+                                    DirectCast(warning.Controls.Find("btnNo", True).Single(), Button).PerformClick()
+                                    Return True
+                                End Function)
+        Dim reports As String() = PrintIndirectCostAllocation(job, False)
+        Assert.Empty(job.Errors)
+        Assert.Equal({"未配賦の間接費があります。||||||", "|B63|B63間接費|当期|4||"}, shown.ToArray())
+        Assert.Empty(reports)
     End Sub
 
     ''' <summary>Rule of the project registration (frmZaiPjInput): an end date before the start is refused on the end date, and nothing is stored.</summary>
@@ -342,6 +344,34 @@ Public Class BPjJobTests
             Db.Exec("DELETE FROM M_ZaiYosoShikibetsu WHERE JimushoID = '0001' AND NaibuID = 1 AND YosoShikibetsuID = 'Zairyohi' AND YosoKbn = 'Z9'")
         End Try
     End Sub
+
+    ''' <summary>Writes the project, the indirect-cost department B63 with its April purchase (and, withRate, its rate to the
+    ''' project: the test's own setup, as no screen writes M_ZaiProjectHaifuRitsu; 031's year-end transfer,
+    ''' ZaiTransferLogic.UpdateZaiProjectHaifuRitsu, only carries next year's rates over, and nothing starts it), runs the
+    ''' cost calculation and prints April's allocation sheet (frmZaiPjHaifugakuOutput); removes them and what the jobs stored.</summary>
+    Private Shared Function PrintIndirectCostAllocation(job As BMenuJob, withRate As Boolean) As String()
+        Dim reports As String() = Nothing
+        WithProject(False, Sub()
+                               Try
+                                   Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, @p0, 'B63', N'B63間接費', '', '6', '0', '0', '0', 1)", KansetsuhiNaibuID)
+                                   If withRate Then Db.Exec("INSERT INTO M_ZaiProjectHaifuRitsu (JimushoID, NaibuID, KiKbn, KansetsuhiNaibuID, BumonNaibuID, Tsukisu, HaifuRitsu, HaifuRitsuKessanNashi, HasuFutan, HasuFutanKessanNashi, HaifuKijunGaku, HaifuKijunGakuKessanNashi) VALUES ('0001', 1, '1', @p0, @p1, 1, 1, 1, 0, 0, 0, 0)", KansetsuhiNaibuID, BumonNaibuID)
+                                   Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 25, @p2, 8800, 1, 8800, 8800)",
+                                           SerialNumber + 1, New Date(2026, 4, 25), KansetsuhiNaibuID)
+                                   reports = Printed.Reports("ZaiPjHaifugakuOutputEdit", Sub()
+                                                                                             job.Run("mnuPjKeisan", Sub(screen) BMenuJob.Press(screen, 10), behindCheck:=True)
+                                                                                             job.Run("mnuPjHaifugakuOutput", Sub(screen) PrintApril(screen), behindCheck:=True)
+                                                                                         End Sub)
+                               Finally
+                                   Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber + 1)
+                                   Db.Exec("DELETE FROM M_ZaiProjectHaifuHassei WHERE JimushoID = '0001' AND NaibuID = 1 AND KansetsuhiNaibuID = @p0", KansetsuhiNaibuID)
+                                   Db.Exec("DELETE FROM M_ZaiProjectHaifuRitsu WHERE JimushoID = '0001' AND NaibuID = 1 AND KansetsuhiNaibuID = @p0", KansetsuhiNaibuID)
+                                   For Each table As String In {"M_ZaiProjectKamokuZandaka", "M_ZaiBumonKamokuZandaka", "M_CmmZaiKomonsakiBumonInfo"}
+                                       Db.Exec("DELETE FROM " & table & " WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", KansetsuhiNaibuID)
+                                   Next
+                               End Try
+                           End Sub)
+        Return reports
+    End Function
 
     ''' <summary>An output screen's April (the months it has) printed as PDF.</summary>
     Private Shared Sub PrintApril(screen As Form)
