@@ -133,6 +133,42 @@ Public Class M2SwJournalScreensTests
     End Sub
 
     ''' <summary>
+    ''' 02-31 with the transfer-voucher style (ShiwakeInputStyleKbn 2) opens the compound voucher itself: May chosen, a
+    ''' voucher (No. 93, 14 May, 現金 / 売上高 3,333 and its 10% tax) typed with Enter through the seeded input settings and
+    ''' its line confirmed (行確定) is listed under the list's headings, and the voucher (確認) is written when the screen
+    ''' closes (the style is put back).
+    ''' </summary>
+    <Fact>
+    Public Sub TheTransferStyleListsTheTypedLineUnderItsHeadingsAndSavesIt()
+        Dim lines As String() = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "ShiwakeInputStyleKbn", "2"}}, Sub() job.Run("mnuSwShiwakeInput", Sub(furikae)
+                ClickMay(furikae)
+                Field(Of Control)(furikae, "txtDenpyoNumber").Focus()
+                Application.DoEvents()
+                J02SwJobTests.Keyboard(furikae, "93~~14~~111~~~~511~~~~3333~~")
+                Field(Of Button)(furikae, "btnRowAffirmation").PerformClick()
+                Application.DoEvents()
+                Dim view As DataGridView = BMenuJob.GridView(Field(Of Control)(furikae, "dgdDenpyoList"))
+                lines = {0, 2}.Select(Function(r) String.Join(" ", view.Columns.Cast(Of DataGridViewColumn)().
+                    Where(Function(c) c.Visible AndAlso Convert.ToString(view(c.Index, r).FormattedValue) <> "").
+                    Select(Function(c) c.HeaderText & "=" & Convert.ToString(view(c.Index, r).FormattedValue)))).ToArray()
+                Field(Of Button)(furikae, "btnBaseAffirmation").PerformClick()
+                Application.DoEvents()
+                furikae.Close()
+                Application.DoEvents()
+            End Sub))
+            Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+            Assert.Equal({"明細=1 金額=3,666 借方=111 科目名=現金 貸方=511 科目名=売上高 金額=3,333 消費税額=外",
+                          "消費税額=0 科目名=税抜 税率=10% 課区=10 消費税額=333"}, lines)
+            Assert.Equal({New Date(2026, 5, 14), 1, 5}, Voucher("SELECT DenpyoDate, KariKamokuNaibuID, KashiKamokuNaibuID FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND Kingaku = 3333"))
+        Finally
+            Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND Kingaku = 3333")
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' 表示 > 元帳: the months 5 to 5 and account 111 confirmed open the ledger with the voucher it holds (4,321 on the
     ''' credit side); its copy to the stacker (behind the VerR07 option, pressed behind it) runs the ledger's own handler;
     ''' the voucher corrected in the input area (No. 8, 23 May, 売上高, 2,468) is written when the ledger closes (戻る, back to
