@@ -5120,12 +5120,10 @@ CREATE TABLE [V_ZaiShiwakeDenpyoInputBase] (
     [SerialNumber] int NULL
 );
 
--- V_ZaiShiwakeDenpyoOutputBase: columns from the SQL of VZaiShiwakeDenpyoOutputBaseDac.vb (view in the original database; a table here)
-CREATE TABLE [V_ZaiShiwakeDenpyoOutputBase] (
-    [JimushoID] nvarchar(20) NULL,
-    [NaibuID] int NULL,
-    [SerialNumber] int NULL
-);
+-- V_ZaiShiwakeDenpyoOutputBase: the vouchers as 025 ZaiSwShisanhyoKanjoShukeiDac.ShiwakeTotalSelect totals them (the
+-- 勘定集計 screen's 合計: Kingaku of the period's vouchers not deleted, by KessanKbn): a view over M_ZaiShiwakeDenpyo.
+CREATE VIEW V_ZaiShiwakeDenpyoOutputBase AS
+SELECT D.* FROM M_ZaiShiwakeDenpyo AS D;
 
 -- V_ZaiShiwakeJishoMeisai: the dictionary entries' lines as 007 VZaiShiwakeJishoMeisaiDac reads them (003's entry screen
 -- opens a saved entry from them): a view here, as V_ZaiShiwakeDenpyoInput, with the columns of its typed DataSet

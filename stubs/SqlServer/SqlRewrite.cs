@@ -833,6 +833,10 @@ namespace SqlServerStandIn
             // FROM naming the target table alone is the target itself: UPDATE x SET ... [WHERE ...]
             if ((where < 0 ? t.Count : where) == from + 2 && t[from + 1].T.Equals(target.T, StringComparison.OrdinalIgnoreCase))
             { t.RemoveRange(from, 2); return t; }
+            // FROM naming the target table alone under an alias is the target under that alias: UPDATE x AS a SET ... [WHERE ...]
+            int alias = from + 2 < t.Count && t[from + 2].Is("AS") ? from + 3 : from + 2;
+            if ((where < 0 ? t.Count : where) == alias + 1 && t[from + 1].T.Equals(target.T, StringComparison.OrdinalIgnoreCase) && t[alias].IsName && !Keywords.Contains(t[alias].T))
+            { var a = t[alias]; t.RemoveRange(from, alias + 1 - from); t.InsertRange(2, new[] { W("AS"), a }); return t; }
             var real = AliasTable(t, from, target);
             if (real == null) return t;
             var o = new List<Tok> { W("UPDATE"), real, W("AS"), new Tok(K.Ident, "__target") };

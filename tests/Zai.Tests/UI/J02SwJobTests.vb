@@ -553,6 +553,58 @@ Public Class J02SwJobTests
     End Sub
 
     ''' <summary>
+    ''' 02-31 with April chosen, its menu 表示 > 合計残高試算表（勘定集計） opens the trial balance in the journal's place: its
+    ''' grid heads コード, 科目名, 前月残高, 借方発生, 貸方発生, 当月残高 and shows the April voucher (普通預金 6,543 to 現金, the
+    ''' test's own) in the debit of 131, its month's balance grown by it; F7 勘定集計 lists the accounts alone with 131 still in
+    ''' it, and F12 brings the journal screen back.
+    ''' </summary>
+    <Fact>
+    Public Sub TheTrialBalanceFromTheMenuShowsTheMonthsAccounts()
+        Dim headings As String = Nothing, debit As String = Nothing, grown As Decimal, accountsAlone As String = Nothing
+        Dim back As Boolean = False
+        Dim job As New BMenuJob(Function(f) False)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                J02GtOutputJobTests.Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, Kingaku, Tekiyo) " &
+                                              "VALUES ('0001', 1, 99031, 0, '0', @p0, 2, 0, 6543, 6543, 1, 0, 6543, 6543, 6543, N'shisanhyo')", New Date(2026, 4, 27))
+                job.Run("mnuSwShiwakeInput", Sub(journal)
+                                                 Dim selector = journal.Controls.Find("GetsujiSelector1", True).Single()
+                                                 If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then
+                                                     ClickMonth(journal.Controls.Find("Button1", True).Single())
+                                                 End If
+                                                 Dim bar As Object = journal.GetType().GetProperty("mnuZaiShiwakeMenu", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(journal)
+                                                 DirectCast(bar.GetType().GetProperty("mnuKcGokeiZandaka1Item", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(bar), MenuItem).PerformClick()
+                                                 Application.DoEvents()
+                                                 Dim shisanhyo As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "frmZaiSwShisanhyoKanjoShukei")
+                                                 If shisanhyo Is Nothing Then Return
+                                                 Dim sheet = DirectCast(shisanhyo.Controls.Find("shtShisanhyo", True).Single(), JalnorexSheetEx)
+                                                 headings = String.Join(" ", Enumerable.Range(0, sheet.MaxColumns).Select(Function(c) sheet.Columns(c).Caption).Where(Function(c) c <> ""))
+                                                 Dim row131 = Function() Enumerable.Range(0, sheet.MaxRows).Where(Function(r) CStr(sheet(0, r).Value) = "131").DefaultIfEmpty(-1).First()
+                                                 Dim r131 As Integer = row131()
+                                                 If r131 >= 0 Then
+                                                     debit = sheet(5, r131).Text
+                                                     grown = CDec(sheet(7, r131).Value) - CDec(sheet(4, r131).Value)
+                                                 End If
+                                                 BMenuJob.Press(shisanhyo, 7)
+                                                 accountsAlone = If(Enumerable.Range(0, sheet.MaxRows).Any(Function(r) CStr(sheet(0, r).Value) = ""), "with totals", If(row131() >= 0, "131", Nothing))
+                                                 BMenuJob.Press(shisanhyo, 12)
+                                                 back = shisanhyo.IsDisposed AndAlso Not journal.IsDisposed AndAlso journal.Visible
+                                             End Sub)
+            Finally
+                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99031")
+                J02GtOutputJobTests.Exec(con, "DELETE FROM T_FwkExclusion WHERE JimushoID = '0001' AND NaibuID = 1 AND DetailesFuncID = 'ZaiF'")
+            End Try
+        End Using
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+        Assert.Equal("コード 科目名 前月残高 借方発生 貸方発生 当月残高", headings)
+        Assert.Equal("6,543", debit)
+        Assert.Equal(6543D, grown)
+        Assert.Equal("131", accountsAlone)
+        Assert.True(back)
+    End Sub
+
+    ''' <summary>
     ''' 02-37: with 27 May typed and 再集計 pressed, the grid lists the accounts with the day's voucher (普通預金 6,543 to
     ''' 現金, the test's own) in the debit column of 131 and the credit column of 111. With a second voucher of the day that
     ''' keeps its tax in it, as 02-31 saves 普通預金 to 売上高 110,000 at 10% outside tax (11,000 on the credit side), the
