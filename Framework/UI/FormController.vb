@@ -163,7 +163,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             End If
         End Sub
 
-        Private Function ShowForm(ByVal formID As String, ByVal parent As Form, ByVal holder As DataHolder) As FormBase
+        Private Function ShowForm(ByVal formID As String, ByVal parent As Form, ByVal holder As DataHolder, Optional ByVal owner As Form = Nothing) As FormBase
             Dim child As FormBase = CreateForm(formID, parent)
             If child Is Nothing Then
                 MessageBox.Show(String.Format("画面 {0} を開けません。", formID), "画面", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -174,6 +174,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                 child.StartPosition = FormStartPosition.Manual
                 child.Location = parent.Location
             End If
+            If owner IsNot Nothing Then child.Owner = owner
             Try
                 child.Show()
             Catch ex As ObjectDisposedException When child.IsDisposed
@@ -192,7 +193,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
         ''' <summary>画面ID の画面を開き、子画面に追加します</summary>
         Public Function OpenAppend(ByVal formID As String, ByVal parent As Form, ByVal holder As DataHolder) As Boolean
-            Return ShowForm(formID, parent, holder) IsNot Nothing
+            ' Added to the parent's own forms: the screen's Owner is the parent (its Load reads the parent through Owner).
+            Return ShowForm(formID, parent, holder, parent) IsNot Nothing
         End Function
 
         ''' <summary>

@@ -605,6 +605,53 @@ Public Class J02SwJobTests
     End Sub
 
     ''' <summary>
+    ''' 02-31 for a client that uses the transitional measure's period-end transfer (01-31's 経過措置の税額を期末振替する請求区分を使用する):
+    ''' with April's purchase of the kind 経過期末 (支払手数料 11,000 with its tax 1,000 at 10%, the test's own) listed, the menu
+    ''' その他の機能 > インボイス経過措置 opens 経過措置 期末残高確認, whose grid heads its columns and shows for 10% and the
+    ''' purchase's tax category the debit tax 1,000, its transferred part 800 (80%) and the total 800; OK closes it.
+    ''' </summary>
+    <Fact>
+    Public Sub TheTransitionalMeasureDialogTotalsThePurchasesTax()
+        Dim headings As String = Nothing, shown As String = Nothing
+        Dim closed As Boolean = False
+        Dim job As New BMenuJob(Function(f) False)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                J02GtOutputJobTests.Exec(con, "UPDATE M_ZaiBasicInfo SET UseKeikasochiKimatsu = 1 WHERE JimushoID = '0001' AND NaibuID = 1")
+                J02GtOutputJobTests.Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
+                                              "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
+                                              "VALUES ('0001', 1, 99041, 0, '0', 904, @p0, 7, 0, 11000, 10000, 0, 1000, '1', '5', 40, '4', 1, 0, 11000, 11000, 0, 0, '0', '0', 0, '2', 11000, N'keikasochi', 0, 0)", New Date(2026, 4, 20))
+                job.Run("mnuSwShiwakeInput", Sub(journal)
+                                                 Dim selector = journal.Controls.Find("GetsujiSelector1", True).Single()
+                                                 If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then
+                                                     ClickMonth(journal.Controls.Find("Button1", True).Single())
+                                                 End If
+                                                 Dim bar As Object = journal.GetType().GetProperty("mnuZaiShiwakeMenu", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(journal)
+                                                 DirectCast(bar.GetType().GetProperty("mnuSwInvoiceKeikasochiMenuItem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(bar), MenuItem).PerformClick()
+                                                 Application.DoEvents()
+                                                 Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "frmZaiSwInvoiceKeikasochi" AndAlso Not f.IsDisposed)
+                                                 If dialog Is Nothing Then Return
+                                                 Dim sheet = DirectCast(dialog.Controls.Find("shtToukiHendouSagaku", True).Single(), JalnorexSheetEx)
+                                                 headings = String.Join(" ", Enumerable.Range(0, sheet.MaxColumns).Select(Function(c) sheet.Columns(c).Caption))
+                                                 shown = String.Join(" ", Enumerable.Range(0, sheet.MaxRows).Select(Function(r) String.Join(" ", Enumerable.Range(0, sheet.MaxColumns).Select(Function(c) sheet(c, r).Text))))
+                                                 DirectCast(dialog.Controls.Find("btnOK", True).Single(), Button).PerformClick()
+                                                 Application.DoEvents()
+                                                 closed = dialog.IsDisposed
+                                             End Sub)
+            Finally
+                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99041")
+                J02GtOutputJobTests.Exec(con, "UPDATE M_ZaiBasicInfo SET UseKeikasochiKimatsu = 0 WHERE JimushoID = '0001' AND NaibuID = 1")
+                J02GtOutputJobTests.Exec(con, "DELETE FROM T_FwkExclusion WHERE JimushoID = '0001' AND NaibuID = 1 AND DetailesFuncID = 'ZaiF'")
+            End Try
+        End Using
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+        Assert.Equal("税率 課税区分 借方消費税額 貸方消費税額 借方振替額 貸方振替額 振替額合計", headings)
+        Assert.Equal("10% 40 1,000 0 800 0 800", shown)
+        Assert.True(closed)
+    End Sub
+
+    ''' <summary>
     ''' 02-37: with 27 May typed and 再集計 pressed, the grid lists the accounts with the day's voucher (普通預金 6,543 to
     ''' 現金, the test's own) in the debit column of 131 and the credit column of 111. With a second voucher of the day that
     ''' keeps its tax in it, as 02-31 saves 普通預金 to 売上高 110,000 at 10% outside tax (11,000 on the credit side), the
