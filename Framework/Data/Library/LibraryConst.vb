@@ -25,7 +25,7 @@ Namespace Jalnorex.Ixvorio.Framework.Library
             ''' <summary>なし</summary>
             None = 0
             ''' <summary>Enter キー</summary>
-            EnterKey = 1
+            EnterKey = 3
         End Enum
 
     End Class

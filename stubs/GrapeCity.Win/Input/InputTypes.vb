@@ -5,8 +5,10 @@ Namespace GrapeCity.Win.Input
 
     Public Enum ExitKeys
         None = 0
-        Enter
-        ShiftEnter
+        ' The forward exit by the Enter (and Tab) key is 3: the screens that name neither Enter nor Tab compare it as Next or
+        ' CType(3, ExitKeys) where their twins compare Enter ("Enterキー、Tabキーを押下した場合", 02-31's debit tax boxes)
+        Enter = 3
+        ShiftEnter = 2
         ' The forward exit by the Enter key: the journal's debit-side handlers name it Tab, its credit side Enter
         Tab = [Enter]
         ShiftTab = 4
@@ -15,8 +17,8 @@ Namespace GrapeCity.Win.Input
         Down
         Left
         Right
-        [Next]
-        PreviousControl
+        [Next] = [Enter]
+        PreviousControl = 11
         CharInput
         CommitExit
         Arrow = 1000

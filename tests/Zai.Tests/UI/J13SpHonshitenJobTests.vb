@@ -57,4 +57,22 @@ Public Class J13SpHonshitenJobTests
         Assert.Equal(1, CInt(merged))
     End Sub
 
+    ''' <summary>
+    ''' 13-31 with 4 typed into 合併する月(自) and Enter twice, through the empty 合併する月(至): the screen puts 4 into 合併する月(至)
+    ''' (a one-month merge needs only the first month typed).
+    ''' </summary>
+    <Fact>
+    Public Sub EnterThroughAnEmptyToMonthTakesTheFromMonth()
+        Dim toMonth As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuSpHonshiten", Sub(screen)
+                                      screen.Controls.Find("uclFromMonth", True).Single().Controls.Find("txtTsukiAppoint", True).Single().Focus()
+                                      Application.DoEvents()
+                                      J02SwJobTests.Keyboard(screen, "4~~")
+                                      toMonth = screen.Controls.Find("uclToMonth", True).Single().Controls.Find("txtTsukiAppoint", True).Single().Text
+                                  End Sub)
+        Assert.True(job.Errors.Count = 0, String.Join(" | ", job.Errors))
+        Assert.Equal("4", toMonth)
+    End Sub
+
 End Class
