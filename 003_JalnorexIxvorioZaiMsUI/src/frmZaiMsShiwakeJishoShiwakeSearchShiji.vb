@@ -82,10 +82,6 @@ Partial Public Class frmZaiMsShiwakeJishoShiwakeSearchShiji
     ''' 財務名称マスタデータ
     ''' </summary>
     Private m_ZaiKbnNameInfoData As ZaiKbnNameInfoData
-    ''' <summary>
-    ''' タイトル部情報を保持(仕訳入力画面系帳票)
-    ''' </summary>
-    Private m_ShiwakeInputBaseDataHolder As ZaiFwShiwakeInputBaseDataHolder
 #End Region
 
 #Region "プロパティ"

@@ -2221,6 +2221,8 @@ Namespace GrapeCity.Win.ElTabelle
 
         Protected Overrides Sub OnCheckChanged(row As Integer, column As Integer)
             RaiseEvent CellNotify(Me, New MCellNotifyEventArgs(ToMPosition(row, column), CellNotifyEvents.CheckedChanged))
+            ' a check box cell's change is also the change of its value, as the sheet tells it (OnCellEdited)
+            RaiseEvent CellNotify(Me, New MCellNotifyEventArgs(ToMPosition(row, column), CellNotifyEvents.ValueChanged))
         End Sub
 
         Protected Overrides Function OnGridLeaveCell(row As Integer, column As Integer, newRow As Integer, newColumn As Integer) As Boolean

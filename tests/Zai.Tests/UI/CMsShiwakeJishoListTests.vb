@@ -1,5 +1,7 @@
+Imports System.Data.SqlClient
 Imports System.Reflection
 Imports GrapeCity.Win.ElTabelle
+Imports Jalnorex.Ixvorio.Framework.DataAccess
 Imports Jalnorex.Ixvorio.Framework.UI
 Imports Jalnorex.Ixvorio.Zai.Fw.Data
 Imports Jalnorex.Ixvorio.Zai.Fw.DataAccess
@@ -216,6 +218,53 @@ Public Class CMsShiwakeJishoListTests
                 Call New Jalnorex.Ixvorio.Zai.Fw2.DataAccess.ZaiFw2ShiwakeJishoMeisaiDac().DeleteInfoFw2JishoID(context.JimushoID, context.Komonsaki.NaibuID, j.JishoID)
             Next
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' 01-36: on the entry 設定 opens, Shift+F7 (仕訳検索) and its 確認 list the client's voucher (the test's April sale 901,
+    ''' 普通預金 to 売上高 110,000) under the list's headings; its tick and 確認 bring it back to the entry, named by its summary.
+    ''' </summary>
+    <Fact>
+    Public Sub TheJournalSearchListsTheVoucherToPick()
+        Dim context = Program.CreateMenu().UserContext
+        Dim listed As String = Nothing, name As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            J02GtOutputJobTests.InsertVoucher(con)
+            Try
+                job.Run("mnuMsShiwakeJishoList", Sub(frm)
+                                                     BMenuJob.Click(frm.Controls.Find("dgdShiwakeJisho", True)(0), 3, 0)
+                                                     Dim entry As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "frmZaiMsShiwakeJishoZaimu2Input" AndAlso Not f.IsDisposed)
+                                                     If entry Is Nothing Then Return
+                                                     BMenuJob.Press(entry, 7, True)
+                                                     For Each screen In {"frmZaiMsShiwakeJishoShiwakeSearchShiji", "frmZaiMsShiwakeListZaimu2"}
+                                                         Dim shown As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = screen AndAlso Not f.IsDisposed)
+                                                         If shown Is Nothing Then Return
+                                                         If screen = "frmZaiMsShiwakeListZaimu2" Then
+                                                             Dim grid = DirectCast(shown.Controls.Find("dgdShiwakeDenpyo", True)(0), JalnorexMultiRowSheetEx)
+                                                             Dim view = BMenuJob.GridView(grid)
+                                                             listed = String.Join(",", Enumerable.Range(1, view.ColumnCount - 1).Where(Function(c) view.Columns(c).Visible AndAlso grid(0, c, 0).Text <> "").Select(Function(c) view.Columns(c).HeaderText & "=" & grid(0, c, 0).Text))
+                                                             BMenuJob.Click(grid, 0, 0)
+                                                         End If
+                                                         DirectCast(shown.Controls.Find("btnBaseAffirmation", True)(0), Button).PerformClick()
+                                                         Application.DoEvents()
+                                                     Next
+                                                     name = entry.Controls.Find("txtTorihikiTekiyoName", True)(0).Text
+                                                     entry.Close()
+                                                     Application.DoEvents()
+                                                 End Sub)
+            Finally
+                J02GtOutputJobTests.DeleteVoucher(con)
+                For Each j In DirectCast(New ZaiShiwakeJishoDac().SelectInfo(context.JimushoID, context.Komonsaki.NaibuID), ZaiShiwakeJishoData).M_ZaiShiwakeJisho.Cast(Of ZaiShiwakeJishoData.M_ZaiShiwakeJishoRow)().Where(Function(x) x.TorihikiTekiyoName = "J02売上").ToArray()
+                    Call New ZaiShiwakeJishoDac().DeleteInfo(context.JimushoID, context.Komonsaki.NaibuID, 0, j.JishoID)
+                    Call New Jalnorex.Ixvorio.Zai.Fw2.DataAccess.ZaiFw2ShiwakeJishoMeisaiDac().DeleteInfoFw2JishoID(context.JimushoID, context.Komonsaki.NaibuID, j.JishoID)
+                Next
+            End Try
+        End Using
+        Assert.Empty(job.Errors)
+        Assert.Equal("伝票番号=901,月=4,日=10,借方=131,科目名=普通預金,貸方=511,科目名=売上高,金額=110,000,摘要=J02売上", listed)
+        Assert.Equal("J02売上", name)
     End Sub
 
 End Class
