@@ -15,7 +15,9 @@ Imports GrapeCity.Win.ElTabelle.Editors
 ' AiteTokureiName, which the counter-account screen fills from mapping.TokureiName with the same combo,
 ' AiteKamoku.vb:867) and ReceiptYoso get the combo editor InitData fills (.10.vb:305-353); AiteKamokuMapping is the
 ' counter-account button (JiKamoku.vb:527, the only button the code handles). Headings from the screens' labels, the
-' code's captions and comments.
+' code's captions and comments, in header row 1, where the code writes its own headings and sets its filter
+' (JiKamoku.vb:836-838, 1793, .3.vb:128). DummyFocusColumn is the cell the code parks the focus on (FocusKeyTemporary,
+' which no file sets; the journal list control's parking cell of that name, 058 ZaiFw2ShiwakeListInputControl.4.vb:421).
 Partial Public Class frmZaiFtSharedMappingBase
 
     ''' <summary>自科目のセル(キー, 列, 行)</summary>
@@ -57,7 +59,7 @@ Partial Public Class frmZaiFtSharedMappingBase
         "Contents2", "ContentsConditions2", "KingakuConditions2",
         "Contents3", "ContentsConditions3", "KingakuConditions3",
         "Tekiyo", "TekiyoConditions", "TokureiName", "AiteTokureiName", "AiteKamokuMapping",
-        "ServiceType", "KamokuType", "DataClass", "Payment", "Renban", "AiteRenban", "PreferenceOrder"}
+        "ServiceType", "KamokuType", "DataClass", "Payment", "Renban", "AiteRenban", "PreferenceOrder", "DummyFocusColumn"}
 
     ''' <summary>テンプレート(1ルール4行)を作ってから読み込みます</summary>
     Protected Overrides Sub OnLoad(ByVal e As EventArgs)
@@ -68,7 +70,7 @@ Partial Public Class frmZaiFtSharedMappingBase
         Dim layout As New Template()
         layout.Cells.MaxRows = 4
         For column As Integer = 0 To headers.Length - 1
-            layout.ColumnHeaders(column, 0).Value = headers(column)
+            layout.ColumnHeaders(column, 1).Value = headers(column)
             layout.Cells.SetColumnWidth(column, widths(column))
         Next
         For i As Integer = 0 To cells.GetLength(0) - 1
@@ -92,6 +94,7 @@ Partial Public Class frmZaiFtSharedMappingBase
         layout.Cells("ReceiptYoso").Editor = New SuperiorComboEditor()
         layout.Cells("AiteKamokuMapping").Editor = New ButtonEditor()
         Me.dgdMapping.Template = layout
+        FocusKeyTemporary = "DummyFocusColumn"
         MyBase.OnLoad(e)
     End Sub
 

@@ -1860,8 +1860,13 @@ Namespace GrapeCity.Win.ElTabelle
             Return New MCell()
         End Function
         Protected Overrides Function ColumnCaption(ByVal column As Integer) As String
-            Dim h As Cell = m_Template.ColumnHeaders.FindTemplateCell(0, column)
-            If h IsNot Nothing Then Return h.Text
+            ' every header row the template defines, on one line (a header cell's caption, else its text)
+            Dim captions As New List(Of String)()
+            For r As Integer = 0 To m_Template.ColumnHeaders.MaxRows - 1
+                Dim h As TCell = TryCast(m_Template.ColumnHeaders.FindTemplateCell(r, column), TCell)
+                If h IsNot Nothing Then captions.Add(If(h.Caption, h.Text))
+            Next
+            If captions.Count > 0 Then Return String.Join(" ", captions.Where(Function(t) t <> ""))
             Dim hc As String = ColumnHeaders.Caption(column)
             If hc IsNot Nothing Then Return hc
             Return m_Template.Cells.GetKey(column, 0)

@@ -54,4 +54,42 @@ Public Class M1FtMappingJobTests
         Assert.True(inView, "the account cell is out of view")
     End Sub
 
+    ''' <summary>The accounting-book job (F01, 006): its first two columns are headed as the screen heads them for the book.</summary>
+    <Fact>
+    Public Sub TheAccountingBookColumnsShowTheBookHeadings()
+        Dim headings As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuFtMappingReceiptInput5",
+                Sub(screen)
+                    Dim view As DataGridView = BMenuJob.GridView(FtScreen.Find(Of MultiRowSheet)(screen, "dgdMapping"))
+                    headings = view.Columns(0).HeaderText & "|" & view.Columns(1).HeaderText
+                End Sub,
+                behindCheck:=True)
+        FtScreen.Sql("DELETE FROM M_ZaiSharedImportMapping WHERE JimushoID = '0001' AND NaibuID = 1 AND ServiceType = 'F01'")
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("帳簿科目名称・条件|帳簿補助科目名称・条件", headings)
+    End Sub
+
+    ''' <summary>F5 相手科目設定 on the default row with 現金 typed opens the counter-account screen for that row.</summary>
+    <Fact>
+    Public Sub F5OpensTheCounterAccountScreenOfTheRow()
+        Dim shown As String = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name = "frmZaiFtSharedMappingAiteKamoku" Then shown = FtScreen.Find(Of Label)(f, "lblTrade").Text & FtScreen.Find(Of Label)(f, "lblTradeName").Text
+                                    Return False
+                                End Function)
+        Try
+            job.Run("mnuFtMappingReceiptInput",
+                    Sub(screen)
+                        FtScreen.TypeCell(FtScreen.Find(Of MultiRowSheet)(screen, "dgdMapping"), 0, "KamokuCode", "111")
+                        BMenuJob.Press(screen, 5)
+                    End Sub,
+                    behindCheck:=True)
+        Finally
+            FtScreen.Sql("DELETE FROM M_ZaiSharedImportMapping WHERE JimushoID = '0001' AND NaibuID = 1 AND ServiceType = 'F01'")
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("取引先名称：すべての条件に該当しない場合", shown)
+    End Sub
+
 End Class
