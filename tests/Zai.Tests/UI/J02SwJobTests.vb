@@ -487,6 +487,15 @@ Public Class J02SwJobTests
         Return c
     End Function
 
+    ''' <summary>April chosen on the journal screen (unless it is already), then its menu item pressed: the screen it opens.</summary>
+    Private Shared Function PressAprilsMenu(journal As Form, item As String) As Form
+        Dim selector = journal.Controls.Find("GetsujiSelector1", True).Single()
+        If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then
+            ClickMonth(journal.Controls.Find("Button1", True).Single())
+        End If
+        Return M2SwJournalScreensTests.PressMenu(journal, item)
+    End Function
+
     ''' <summary>A left click on a month of the month selector, with the pointer over it (the selector reads the pointer).</summary>
     Friend Shared Sub ClickMonth(month As Control)
         Cursor.Position = month.PointToScreen(New System.Drawing.Point(month.Width \ 2, month.Height \ 2))
@@ -569,14 +578,7 @@ Public Class J02SwJobTests
                 J02GtOutputJobTests.Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, Kingaku, Tekiyo) " &
                                               "VALUES ('0001', 1, 99031, 0, '0', @p0, 2, 0, 6543, 6543, 1, 0, 6543, 6543, 6543, N'shisanhyo')", New Date(2026, 4, 27))
                 job.Run("mnuSwShiwakeInput", Sub(journal)
-                                                 Dim selector = journal.Controls.Find("GetsujiSelector1", True).Single()
-                                                 If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then
-                                                     ClickMonth(journal.Controls.Find("Button1", True).Single())
-                                                 End If
-                                                 Dim bar As Object = journal.GetType().GetProperty("mnuZaiShiwakeMenu", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(journal)
-                                                 DirectCast(bar.GetType().GetProperty("mnuKcGokeiZandaka1Item", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(bar), MenuItem).PerformClick()
-                                                 Application.DoEvents()
-                                                 Dim shisanhyo As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "frmZaiSwShisanhyoKanjoShukei")
+                                                 Dim shisanhyo As Form = PressAprilsMenu(journal, "mnuKcGokeiZandaka1Item")
                                                  If shisanhyo Is Nothing Then Return
                                                  Dim sheet = DirectCast(shisanhyo.Controls.Find("shtShisanhyo", True).Single(), JalnorexSheetEx)
                                                  headings = String.Join(" ", Enumerable.Range(0, sheet.MaxColumns).Select(Function(c) sheet.Columns(c).Caption).Where(Function(c) c <> ""))
@@ -623,14 +625,7 @@ Public Class J02SwJobTests
                                               "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
                                               "VALUES ('0001', 1, 99041, 0, '0', 904, @p0, 7, 0, 11000, 10000, 0, 1000, '1', '5', 40, '4', 1, 0, 11000, 11000, 0, 0, '0', '0', 0, '2', 11000, N'keikasochi', 0, 0)", New Date(2026, 4, 20))
                 job.Run("mnuSwShiwakeInput", Sub(journal)
-                                                 Dim selector = journal.Controls.Find("GetsujiSelector1", True).Single()
-                                                 If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then
-                                                     ClickMonth(journal.Controls.Find("Button1", True).Single())
-                                                 End If
-                                                 Dim bar As Object = journal.GetType().GetProperty("mnuZaiShiwakeMenu", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(journal)
-                                                 DirectCast(bar.GetType().GetProperty("mnuSwInvoiceKeikasochiMenuItem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(bar), MenuItem).PerformClick()
-                                                 Application.DoEvents()
-                                                 Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "frmZaiSwInvoiceKeikasochi" AndAlso Not f.IsDisposed)
+                                                 Dim dialog As Form = PressAprilsMenu(journal, "mnuSwInvoiceKeikasochiMenuItem")
                                                  If dialog Is Nothing Then Return
                                                  Dim sheet = DirectCast(dialog.Controls.Find("shtToukiHendouSagaku", True).Single(), JalnorexSheetEx)
                                                  headings = String.Join(" ", Enumerable.Range(0, sheet.MaxColumns).Select(Function(c) sheet.Columns(c).Caption))

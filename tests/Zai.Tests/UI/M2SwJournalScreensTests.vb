@@ -463,7 +463,7 @@ Public Class M2SwJournalScreensTests
     End Function
 
     ''' <summary>Clicks the item of the screen's menu bar and returns the screen it opened (Nothing for a dialog that closed).</summary>
-    Private Shared Function PressMenu(screen As Form, item As String) As Form
+    Friend Shared Function PressMenu(screen As Form, item As String) As Form
         Dim before As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
         Field(Of MenuItem)(screen.Menu, item).PerformClick()
         Application.DoEvents()
