@@ -30,18 +30,7 @@ Partial Public Class frmZaiMsShiwakeJishoZaimu2Input
             New String() {"課税区分", "70", "KashiBumonName", "Key22=KashiSeikyuKbnCode", "KashiKazeiKbnName1"},
             New String() {"金額", "90", "Kingaku", "", "ShohizeiKingaku"},
             New String() {"摘要", "200", "Tekiyo", "Key23=InvoiceNumber", ""}}
-        For c As Integer = 0 To columns.Length - 1
-            layout.ColumnHeaders(c, 0).Value = columns(c)(0)
-            layout.Cells.SetColumnWidth(c, CInt(columns(c)(1)))
-            For r As Integer = 0 To 2
-                Dim field As String = columns(c)(2 + r)
-                If field.Contains("=") Then
-                    layout.Cells.SetKey(field.Substring(0, field.IndexOf("="c)), c, r)
-                    field = field.Substring(field.IndexOf("="c) + 1)
-                End If
-                layout.Cells(c, r).DataField = field
-            Next
-        Next
+        Jalnorex.Ixvorio.Framework.UI.TemplateColumns.LayOut(layout, columns)
         ' GetDispRowCount counts a line's height over the row headers' three rows.
         layout.RowHeaders(0, 2).Value = Nothing
         Dim amount As New NumberFormat("#,##0", "", "", "-", "", "", "")

@@ -38,18 +38,7 @@ Partial Public Class frmZaiMsShiwakeListZaimu2
             New String() {"", "0", "Key90=KariZeiritsuKbn", "", ""},
             New String() {"", "0", "Key91=KashiZeiritsuKbn", "", ""},
             New String() {"付箋", "40", "", "", "FusenColorKbn"}}
-        For c As Integer = 0 To columns.Length - 1
-            layout.ColumnHeaders(c, 0).Value = columns(c)(0)
-            layout.Cells.SetColumnWidth(c, CInt(columns(c)(1)))
-            For r As Integer = 0 To 2
-                Dim field As String = columns(c)(2 + r)
-                If field.Contains("=") Then
-                    layout.Cells.SetKey(field.Substring(0, field.IndexOf("="c)), c, r)
-                    field = field.Substring(field.IndexOf("="c) + 1)
-                End If
-                layout.Cells(c, r).DataField = field
-            Next
-        Next
+        Jalnorex.Ixvorio.Framework.UI.TemplateColumns.LayOut(layout, columns)
         ' GetDispRowCount counts a voucher's height over the row headers' three rows.
         layout.RowHeaders(0, 2).Value = Nothing
         layout.Cells(ShiwakeColumn.SelectCheck, 0).Editor = New CheckBoxEditor()

@@ -39,18 +39,7 @@ Partial Public Class frmZaiSpIkkatsuChikanList
             New String() {"摘要", "180", "Tekiyo=Tekiyo", "", "TokureiName=TokureiName"},
             New String() {"通番", "0", "SerialNumber=SerialNumber", "", ""},
             New String() {"付箋", "40", "", "", "FusenColorKbn"}}
-        For c As Integer = 0 To columns.Length - 1
-            layout.ColumnHeaders(c, 0).Value = columns(c)(0)
-            layout.Cells.SetColumnWidth(c, CInt(columns(c)(1)))
-            For r As Integer = 0 To 2
-                Dim field As String = columns(c)(2 + r)
-                If field.Contains("=") Then
-                    layout.Cells.SetKey(field.Substring(0, field.IndexOf("="c)), c, r)
-                    field = field.Substring(field.IndexOf("="c) + 1)
-                End If
-                layout.Cells(c, r).DataField = field
-            Next
-        Next
+        Jalnorex.Ixvorio.Framework.UI.TemplateColumns.LayOut(layout, columns)
         ' a voucher's three rows in the row header, whose heights GetDispRowCount adds up
         layout.RowHeaders(0, 2).Value = Nothing
         layout.Cells(0, 0).Editor = New CheckBoxEditor() With {.TrueValue = "1", .FalseValue = "0"}

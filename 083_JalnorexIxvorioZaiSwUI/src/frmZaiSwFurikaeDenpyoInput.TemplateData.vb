@@ -45,19 +45,8 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
             New String() {"請求", "28", "", "", "Key29=KashiSeikyuKbn"},
             New String() {"金額", "64", "KashiKingaku", "", ""},
             New String() {"消費税額", "52", "Key31=KashiShohizeiTorihikiKbn", "", "Key32=KashiShohizeiKingaku"}}
-        For c As Integer = 0 To columns.Length - 1
-            layout.ColumnHeaders(c, 0).Value = columns(c)(0)
-            layout.Cells.SetColumnWidth(c, CInt(columns(c)(1)))
-            For r As Integer = 0 To 2
-                Dim field As String = columns(c)(2 + r)
-                If field.Contains("=") Then
-                    layout.Cells.SetKey(field.Substring(0, field.IndexOf("="c)), c, r)
-                    field = field.Substring(field.IndexOf("="c) + 1)
-                End If
-                layout.Cells(c, r).DataField = field
-            Next
-            layout.RowHeaders(0, 0).Value = Nothing
-        Next
+        Jalnorex.Ixvorio.Framework.UI.TemplateColumns.LayOut(layout, columns)
+        layout.RowHeaders(0, 0).Value = Nothing
         layout.RowHeaders(0, 2).Value = Nothing
         Dim amount As New NumberFormat("#,##0", "", "", "-", "", "", "")
         For Each cell As Integer() In {New Integer() {1, 0}, New Integer() {2, 2}, New Integer() {21, 0}, New Integer() {22, 2}}

@@ -40,19 +40,8 @@ Partial Public Class frmZaiSwZaimu2Input
             New String() {"摘要", "96", "", "", "Tekiyo"},
             New String() {"付加", "36", "Key3_3=", "", ""},
             New String() {"付箋", "32", "", "", "FusenColorKbn"}}
-        For c As Integer = 0 To columns.Length - 1
-            layout.ColumnHeaders(c, 0).Value = columns(c)(0)
-            layout.Cells.SetColumnWidth(c, CInt(columns(c)(1)))
-            For r As Integer = 0 To 2
-                Dim field As String = columns(c)(2 + r)
-                If field.Contains("=") Then
-                    layout.Cells.SetKey(field.Substring(0, field.IndexOf("="c)), c, r)
-                    field = field.Substring(field.IndexOf("="c) + 1)
-                End If
-                layout.Cells(c, r).DataField = field
-            Next
-            layout.RowHeaders(0, 0).Value = Nothing
-        Next
+        Jalnorex.Ixvorio.Framework.UI.TemplateColumns.LayOut(layout, columns)
+        layout.RowHeaders(0, 0).Value = Nothing
         layout.RowHeaders(0, 2).Value = Nothing
         Dim amount As New NumberFormat("#,##0", "", "", "-", "", "", "")
         layout.Cells(16, 0).Editor = New NumberEditor() With {.DisplayFormat = amount}

@@ -815,4 +815,29 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
     End Class
 
+    ''' <summary>
+    ''' Written for this build: the *.TemplateData.vb pieces give the templates that the designer's .resx entries, which no
+    ''' file holds, would give. Each column is its heading, its width and, for rows 0 to 2, the DataField it shows, written
+    ''' "Key=DataField" where the screen's code addresses that cell by a key.
+    ''' </summary>
+    Public Module TemplateColumns
+
+        ''' <summary>見出し・幅・3行分のキーとデータ項目を列ごとにテンプレートへ設定します</summary>
+        Public Sub LayOut(ByVal layout As Template, ByVal columns As String()())
+            For c As Integer = 0 To columns.Length - 1
+                layout.ColumnHeaders(c, 0).Value = columns(c)(0)
+                layout.Cells.SetColumnWidth(c, CInt(columns(c)(1)))
+                For r As Integer = 0 To 2
+                    Dim field As String = columns(c)(2 + r)
+                    If field.Contains("=") Then
+                        layout.Cells.SetKey(field.Substring(0, field.IndexOf("="c)), c, r)
+                        field = field.Substring(field.IndexOf("="c) + 1)
+                    End If
+                    layout.Cells(c, r).DataField = field
+                Next
+            Next
+        End Sub
+
+    End Module
+
 End Namespace
