@@ -149,7 +149,34 @@ Public Class MenuJobTests
             If done.Wait(timeout) Then Return result
             ' The menu's thread is stuck and its menu holds the office's lock, so later presses can't run.
             hung = "the menu stopped answering in an earlier case"
-            Return String.Format("no answer within {0}s; messages: {1}", timeout.TotalSeconds, String.Join(" | ", messages))
+            Return String.Format("no answer within {0}s; messages: {1}{2}{3}", timeout.TotalSeconds, String.Join(" | ", messages), vbLf, ThreadDump())
+        End Function
+
+        <Runtime.InteropServices.DllImport("libc")> Private Shared Function dup(fd As Integer) As Integer
+        End Function
+        <Runtime.InteropServices.DllImport("libc")> Private Shared Function dup2(fd As Integer, target As Integer) As Integer
+        End Function
+        <Runtime.InteropServices.DllImport("libc")> Private Shared Function fflush(stream As IntPtr) As Integer
+        End Function
+        <Runtime.InteropServices.DllImport("libc")> Private Shared Function kill(pid As Integer, signal As Integer) As Integer
+        End Function
+
+        ''' <summary>
+        ''' Every thread's stack as Mono prints it on SIGQUIT to standard output, caught in a file for a few seconds,
+        ''' so a stuck menu thread names the frame it stopped in.
+        ''' </summary>
+        Private Shared Function ThreadDump() As String
+            Dim dumpFile As String = Path.GetTempFileName()
+            Using dump As New FileStream(dumpFile, FileMode.Create)
+                Dim standardOutput As Integer = dup(1)
+                fflush(IntPtr.Zero)
+                dup2(dump.SafeFileHandle.DangerousGetHandle().ToInt32(), 1)
+                kill(Process.GetCurrentProcess().Id, 3)
+                Thread.Sleep(5000)
+                fflush(IntPtr.Zero)
+                dup2(standardOutput, 1)
+            End Using
+            Return File.ReadAllText(dumpFile)
         End Function
 
         ''' <summary>
