@@ -25,6 +25,8 @@ Public Class M1FtReceiptDataImportJobTests
                 listed = String.Join(" ", {"DenpyoMonth", "DenpyoDay", "KariKamokuName", "KashiKamokuName", "Kingaku", "Tekiyo"}.Select(Function(k) grid(0, k).Text))
                 Dim list As MultiRowSheet = FtScreen.Find(Of MultiRowSheet)(screen, "dgdDataList")
                 images = String.Join(" ", {"TradeDateWareki", "DataTypeName", "TradeName", "AmauntOrCount"}.Select(Function(k) list(0, k).Text))
+                ' the list shows before the analysis thread ends, and F10 meanwhile only says 処理中です: pressed once the bar shows its end
+                Wait(Function() FtScreen.Find(Of Jalnorex.Ixvorio.Framework.UI.JalnorexFunctionControl)(screen, "uclBaseFunction").SF11KeyText, Function(t) t = "一時保存終了")
                 BMenuJob.Press(screen, 10)
                 saved = FtScreen.Rows("SELECT DenpyoDate, KariKamokuNaibuID, KashiKamokuNaibuID, Kingaku FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber > @p0 ORDER BY SerialNumber", lastSerial)
             End Sub,
