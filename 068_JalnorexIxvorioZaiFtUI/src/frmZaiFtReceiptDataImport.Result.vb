@@ -20,7 +20,9 @@ Partial Public Class frmZaiFtReceiptDataImport
 
     ''' <summary>解析結果の表示(解析スレッドから呼ばれた時は画面スレッドで実行)</summary>
     Private Sub SetAnalysisResult(ByVal instructData As ZaiFw2FintechAnalysisInstructData, ByVal analysisResult As ZaiFwFintechAnalysisResultModel, ByVal isSeizo As Boolean, ByVal isError As Boolean)
-        If Me.InvokeRequired Then
+        ' the analysis thread hands the result to the screen's thread (under Mono InvokeRequired can say False on it), so the rows
+        ' are made once Load has joined initDataThread and its shiwakeDenpyoData is there (SetDuplicate)
+        If Me.InvokeRequired OrElse Threading.Thread.CurrentThread Is threadAnalysis Then
             Me.Invoke(setAnalysisResultDelegate, instructData, analysisResult, isSeizo, isError)
             Return
         End If
