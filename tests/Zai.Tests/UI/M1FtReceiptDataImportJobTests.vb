@@ -101,8 +101,12 @@ Public Class M1FtReceiptDataImportJobTests
             FtScreen.Sql("INSERT INTO M_ZaiSharedImportMapping (JimushoID, NaibuID, ServiceType, KamokuType, DataClass, Payment, Renban, AiteRenban, PreferenceOrder, IsAutoRegist, IsPointPay, ContentsConditions, KingakuConditions, KamokuNaibuID, TekiyoConditions) " &
                          "VALUES ('0001', 1, 'F01', @p0, '001', '1', 0, 0, 0, 0, 0, '0', 0, @p1, '0')", rule.Type, rule.Kamoku)
         Next
+        ' the screen's work folder (its copies of the images, in the user's application data) in the test's own folder:
+        ' test runs side by side share the user's, where another run's image1.jpg took the place of this one's
+        Dim configHome As String = Environment.GetEnvironmentVariable("XDG_CONFIG_HOME")
         FintechStandIn.WithContract(True, False, False,
             Sub()
+                Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", folder)
                 Try
                     job.Run("mnuFtReceiptDataImport",
                             Sub(opened)
@@ -122,6 +126,7 @@ Public Class M1FtReceiptDataImportJobTests
                     FtScreen.Sql("DELETE FROM M_ZaiSharedImportMapping WHERE JimushoID = '0001' AND NaibuID = 1 AND ServiceType = 'F01'")
                     FtScreen.Sql("UPDATE M_ZaiFintechInfo SET ImageStorageType = '0' WHERE JimushoID = '0001' AND NaibuID = 1")
                     FtScreen.Sql("DELETE FROM M_FwkFolderSetting WHERE JimushoID = '0001' AND FolderKey = 'ExportFolderPath'")
+                    Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", configHome)
                     Directory.Delete(folder, True)
                 End Try
             End Sub)
