@@ -160,6 +160,8 @@ Public Class MenuJobTests
         End Function
         <Runtime.InteropServices.DllImport("libc")> Private Shared Function kill(pid As Integer, signal As Integer) As Integer
         End Function
+        <Runtime.InteropServices.DllImport("libc")> Private Shared Function close(fd As Integer) As Integer
+        End Function
 
         ''' <summary>
         ''' Every thread's stack as Mono prints it on SIGQUIT to standard output, caught in a file for a few seconds,
@@ -175,8 +177,11 @@ Public Class MenuJobTests
                 Thread.Sleep(5000)
                 fflush(IntPtr.Zero)
                 dup2(standardOutput, 1)
+                close(standardOutput)
             End Using
-            Return File.ReadAllText(dumpFile)
+            Dim text As String = File.ReadAllText(dumpFile)
+            File.Delete(dumpFile)
+            Return text
         End Function
 
         ''' <summary>
