@@ -2500,7 +2500,8 @@ GO
 -- month 1 (HaifuRuikeiGaku), else 0; a total account's allocations are signed by its side (an expense allocated lowers a
 -- profit total), and with @HaifuFlg '1' (the outputs' 配賦額 含む) they count in the total's change and balance too, as the
 -- outputs print them under the total as (内共通費配賦額). The ...KessanNashi columns leave out the settlement vouchers; the
--- others hold them when @KessanShiwake is 'True' or '1'.
+-- others hold them when @KessanShiwake is 'True' or '1'. A summary department (任意集計先) holds, besides its own, the figures
+-- and allocations of the departments it sums: its links of kind 2 in M_ZaiBumonHaifuShukei, as 05-33's 設定 saves them.
 CREATE FUNCTION UF_ZaiFw2GetGokeiBumonZandaka (@JimushoID nvarchar(20), @NaibuID int, @KiKbn int, @KessanShiwake nvarchar(10),
     @HaifuFlg nvarchar(2))
 RETURNS TABLE
@@ -2516,11 +2517,21 @@ RETURN (
           JOIN M_ZaiGokeiKamoku AS C ON C.JimushoID = @JimushoID AND C.NaibuID = @NaibuID AND C.ShukeisakiNaibuID = T.ChildNaibuID
                                     AND C.GokeiNaibuID <> C.ShukeisakiNaibuID
     ),
+    Shukei (BumonNaibuID, MeisaiNaibuID) AS (
+        SELECT B.BumonNaibuID, B.BumonNaibuID
+          FROM M_CmmZaiKomonsakiBumonInfo AS B
+         WHERE B.JimushoID = @JimushoID AND B.NaibuID = @NaibuID
+        UNION
+        SELECT S.BumonNaibuID, S.HaihusakiBumonNaibuID
+          FROM M_ZaiBumonHaifuShukei AS S
+         WHERE S.JimushoID = @JimushoID AND S.NaibuID = @NaibuID AND S.KyotsuhiBumon = '2'
+    ),
     Haifu (BumonNaibuID, KamokuNaibuID, HN1, HN2, HN3, HN4, HN5, HN6, HN7, HN8, HN9, HN10, HN11, HN12, HN13, HF1, HF2, HF3, HF4, HF5, HF6, HF7, HF8, HF9, HF10, HF11, HF12, HF13) AS (
-        SELECT H.BumonNaibuID, H.KamokuNaibuID,
+        SELECT S.BumonNaibuID, H.KamokuNaibuID,
                SUM(H.HaifuHasseiGaku1KessanNashi) AS HN1, SUM(H.HaifuHasseiGaku2KessanNashi) AS HN2, SUM(H.HaifuHasseiGaku3KessanNashi) AS HN3, SUM(H.HaifuHasseiGaku4KessanNashi) AS HN4, SUM(H.HaifuHasseiGaku5KessanNashi) AS HN5, SUM(H.HaifuHasseiGaku6KessanNashi) AS HN6, SUM(H.HaifuHasseiGaku7KessanNashi) AS HN7, SUM(H.HaifuHasseiGaku8KessanNashi) AS HN8, SUM(H.HaifuHasseiGaku9KessanNashi) AS HN9, SUM(H.HaifuHasseiGaku10KessanNashi) AS HN10, SUM(H.HaifuHasseiGaku11KessanNashi) AS HN11, SUM(H.HaifuHasseiGaku12KessanNashi) AS HN12, SUM(H.HaifuHasseiGaku13KessanNashi) AS HN13, SUM(H.HaifuHasseiGaku1) AS HF1, SUM(H.HaifuHasseiGaku2) AS HF2, SUM(H.HaifuHasseiGaku3) AS HF3, SUM(H.HaifuHasseiGaku4) AS HF4, SUM(H.HaifuHasseiGaku5) AS HF5, SUM(H.HaifuHasseiGaku6) AS HF6, SUM(H.HaifuHasseiGaku7) AS HF7, SUM(H.HaifuHasseiGaku8) AS HF8, SUM(H.HaifuHasseiGaku9) AS HF9, SUM(H.HaifuHasseiGaku10) AS HF10, SUM(H.HaifuHasseiGaku11) AS HF11, SUM(H.HaifuHasseiGaku12) AS HF12, SUM(H.HaifuHasseiGaku13) AS HF13
           FROM UF_ZaiFw2GetBumonHaifuCalc(@JimushoID, @NaibuID, @KiKbn, @KessanShiwake) AS H
-         GROUP BY H.BumonNaibuID, H.KamokuNaibuID
+          JOIN Shukei AS S ON S.MeisaiNaibuID = H.BumonNaibuID
+         GROUP BY S.BumonNaibuID, H.KamokuNaibuID
     ),
     Kamoku (BumonNaibuID, KamokuNaibuID, ShukeisakiNaibuID, KariN1, KashiN1, KariN2, KashiN2, KariN3, KashiN3, KariN4, KashiN4, KariN5, KashiN5, KariN6, KashiN6, KariN7, KashiN7, KariN8, KashiN8, KariN9, KashiN9, KariN10, KashiN10, KariN11, KashiN11, KariN12, KashiN12, KariN13, KashiN13, KariF1, KashiF1, KariF2, KashiF2, KariF3, KashiF3, KariF4, KashiF4, KariF5, KashiF5, KariF6, KashiF6, KariF7, KashiF7, KariF8, KashiF8, KariF9, KashiF9, KariF10, KashiF10, KariF11, KashiF11, KariF12, KashiF12, KariF13, KashiF13, HN1, HN2, HN3, HN4, HN5, HN6, HN7, HN8, HN9, HN10, HN11, HN12, HN13, HF1, HF2, HF3, HF4, HF5, HF6, HF7, HF8, HF9, HF10, HF11, HF12, HF13, KSign) AS (
         SELECT B.BumonNaibuID, K.KamokuNaibuID, K.ShukeisakiNaibuID,
@@ -2528,8 +2539,9 @@ RETURN (
                ISNULL(MAX(H.HN1), 0), ISNULL(MAX(H.HN2), 0), ISNULL(MAX(H.HN3), 0), ISNULL(MAX(H.HN4), 0), ISNULL(MAX(H.HN5), 0), ISNULL(MAX(H.HN6), 0), ISNULL(MAX(H.HN7), 0), ISNULL(MAX(H.HN8), 0), ISNULL(MAX(H.HN9), 0), ISNULL(MAX(H.HN10), 0), ISNULL(MAX(H.HN11), 0), ISNULL(MAX(H.HN12), 0), ISNULL(MAX(H.HN13), 0), ISNULL(MAX(H.HF1), 0), ISNULL(MAX(H.HF2), 0), ISNULL(MAX(H.HF3), 0), ISNULL(MAX(H.HF4), 0), ISNULL(MAX(H.HF5), 0), ISNULL(MAX(H.HF6), 0), ISNULL(MAX(H.HF7), 0), ISNULL(MAX(H.HF8), 0), ISNULL(MAX(H.HF9), 0), ISNULL(MAX(H.HF10), 0), ISNULL(MAX(H.HF11), 0), ISNULL(MAX(H.HF12), 0), ISNULL(MAX(H.HF13), 0), CASE WHEN K.KariKashiKbn = '1' THEN -1 ELSE 1 END
           FROM M_CmmZaiKomonsakiBumonInfo AS B
          CROSS JOIN M_ZaiKanjoKamoku AS K
+          JOIN Shukei AS S ON S.BumonNaibuID = B.BumonNaibuID
           LEFT JOIN (SELECT * FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, @KiKbn)
-                     UNION ALL SELECT * FROM UF_ZaiFw2GetBumonNyuryokuMeisai(@JimushoID, @NaibuID, @KiKbn)) AS L ON L.BumonNaibuID = B.BumonNaibuID AND L.KamokuNaibuID = K.KamokuNaibuID
+                     UNION ALL SELECT * FROM UF_ZaiFw2GetBumonNyuryokuMeisai(@JimushoID, @NaibuID, @KiKbn)) AS L ON L.BumonNaibuID = S.MeisaiNaibuID AND L.KamokuNaibuID = K.KamokuNaibuID
           LEFT JOIN Haifu AS H ON H.BumonNaibuID = B.BumonNaibuID AND H.KamokuNaibuID = K.KamokuNaibuID
          WHERE B.JimushoID = @JimushoID AND B.NaibuID = @NaibuID AND K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID AND K.ShiyoKbn = '1'
          GROUP BY B.BumonNaibuID, K.KamokuNaibuID, K.ShukeisakiNaibuID, K.KariKashiKbn

@@ -1,4 +1,5 @@
-﻿Imports Jalnorex.Ixvorio.Zai.Fw.UI
+﻿Imports Jalnorex.Ixvorio.Framework.UI
+Imports Jalnorex.Ixvorio.Zai.Fw.UI
 
 ''' <summary>
 ''' Three department outputs of 060 on the department page (offered with the client's department management on, its
@@ -154,13 +155,71 @@ Public Class BBmRengetsuYosanKanriJobTests
     End Sub
 
     ''' <summary>
+    ''' 05-51 部門別損益計算書 with its first choice, 任意集計: a summary department (880, kind 2) whose 設定 on 05-33
+    ''' 任意集計先 takes two departments (881, 882, typed into the dialog and saved by its 確認), and April vouchers of
+    ''' 支払手数料 on 881 (6,060) and 882 (3,030). April, PDF, F9: the page heads 880's column first with its members' sum,
+    ''' 9,090, and the two departments' own columns after it, their ratios taken against 880's.
+    ''' </summary>
+    <Fact>
+    Public Sub SummaryDepartmentsColumnSumsItsMembers()
+        Dim job As New BMenuJob(Function(f)
+                                    If Not f.Controls.Find("dgdBumonHaifuShukei", True).Any() Then Return False
+                                    f.Controls.Find("dgdBumonHaifuShukei", True).Single().Focus()
+                                    Application.DoEvents()
+                                    J02SwJobTests.Keyboard(f, "881~882~")
+                                    DirectCast(f.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                    Application.DoEvents()
+                                    Return False
+                                End Function)
+        Dim reports As String() = Nothing
+        ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}},
+            Sub()
+                Try
+                    Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 99641, '880', N'集計部門', '', '2', '1', '0', '0', 1)")
+                    Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 99642, '881', N'第一部門', '', '0', '0', '0', '0', 2)")
+                    Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 99643, '882', N'第二部門', '', '0', '0', '0', '0', 3)")
+                    Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 99641, 0, '0', @p0, 7, 99642, 6060, 1, 6060, 6060)", New Date(2026, 4, 12))
+                    Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 99642, 0, '0', @p0, 7, 99643, 3030, 1, 3030, 3030)", New Date(2026, 4, 13))
+                    job.Run("mnuBmNinniShukeisakiInput", Sub(screen)
+                                                             Dim sheet = DirectCast(screen.Controls.Find("dgdBumonInfo", True).Single(), JalnorexMultiRowSheetEx)
+                                                             Dim view As DataGridView = sheet.Controls.OfType(Of DataGridView)().Single()
+                                                             ' A click on 880's 設定 button cell opens the dialog answered above.
+                                                             Dim button As Drawing.Rectangle = sheet.PositionToRectangle(New GrapeCity.Win.ElTabelle.MPosition(0, 3, 0))
+                                                             Dim hit = view.HitTest(button.X + 2, button.Y + 2)
+                                                             GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view, {New DataGridViewCellEventArgs(hit.ColumnIndex, hit.RowIndex)})
+                                                             Application.DoEvents()
+                                                         End Sub)
+                    reports = Printed.Reports("ZaiBmSonnekiOutputEditControl", Sub() job.Run("mnuBmSonnekiOutput", Sub(screen)
+                                                        DirectCast(screen.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                                        DirectCast(screen.Controls.Find("uclToOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                                        DirectCast(screen.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                                        BMenuJob.Press(screen, 9)
+                                                    End Sub))
+                Finally
+                    Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (99641, 99642)")
+                    Db.Exec("DELETE FROM M_ZaiBumonKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID IN (99641, 99642, 99643)")
+                    Db.Exec("DELETE FROM M_ZaiBumonHaifuShukei WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = 99641")
+                    Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID IN (99641, 99642, 99643)")
+                End Try
+            End Sub)
+        Assert.Empty(job.Errors)
+        Assert.True(reports.Length = 1, String.Join(" | ", job.Messages))
+        Dim text As String = reports(0)
+        For Each shown As String In {"lblRuikeiKingaku1: 集計部門", "lblRuikeiKingaku2: 第一部門", "lblRuikeiKingaku3: 第二部門"}
+            Assert.Contains(shown, text)
+        Next
+        ' The ratios taken against the summary department's sum (before: 第一部門 first at 100.0, 第二部門 at 50.0).
+        Assert.Matches("KamokuName: 支払手数料\n.*RuikeiKingaku1: 9,090\n.*Koseihi1: 100.0\n.*RuikeiKingaku2: 6,060\n.*Koseihi2: 66.7\n.*RuikeiKingaku3: 3,030\n.*Koseihi3: 33.3\n", text.Replace(vbCrLf, vbLf))
+    End Sub
+
+    ''' <summary>
     ''' 05-55 業績評価表 (mnuBmGyosekiHyokaOutput): an aggregation department (G1, kind 2 as 05-33 stores it, level 1) that
     ''' sums a department (A2, as its 設定 links it) and April vouchers on A2 (its balances recalculated as saving a voucher
     ''' does): a sale of 50,000, a purchase of 10,000 and 支払手数料 6,060. April typed, the screen's first choice (the
-    ''' aggregation departments), PDF chosen: F9 prints G1's page with A2's column, each voucher on its seeded line (report 14,
-    ''' in thousands, the output style's unit: 売上高 50 at line 6, 仕入高 10 at 7, 支払手数料 6 at 13) and the form's closing
-    ''' rows with their names: 売上原価 10 (11), 売上総利益 40 (12: line 6 less line 11), 販売費及び一般管理費 6 (50); G1's own
-    ''' column, with no figures, is left out as the logic leaves such columns out.
+    ''' aggregation departments), PDF chosen: F9 prints G1's page, G1's column first with the figures of A2 it sums, then A2's
+    ''' (before, G1's column was left out, as the logic leaves a column without figures out), each voucher on its seeded line
+    ''' (report 14, in thousands, the output style's unit: 売上高 50 at line 6, 仕入高 10 at 7, 支払手数料 6 at 13) and the
+    ''' form's closing rows with their names: 売上原価 10 (11), 売上総利益 40 (12: line 6 less line 11), 販売費及び一般管理費 6 (50).
     ''' </summary>
     <Fact>
     Public Sub PerformanceTablePrintsTheAggregatedDepartmentsVoucher()
@@ -195,7 +254,8 @@ Public Class BBmRengetsuYosanKanriJobTests
         Assert.Empty(job.Errors)
         Assert.True(reports.Length = 1, String.Join(" | ", job.Messages))
         Dim text As String = reports(0)
-        Assert.Contains("BumonName(1): 第二部門", text)
+        Assert.Contains("BumonName(1): 集計部門", text)
+        Assert.Contains("BumonName(2): 第二部門", text)
         ' In thousand yen, the output style's unit.
         For Each line As String() In {({"6", "売上高", "50"}), ({"7", "仕入高", "10"}), ({"13", "支払手数料", "6"})}
             Assert.Contains("KamokuName(" & line(0) & "): " & line(1), text)
