@@ -400,12 +400,15 @@ Public Class frmZaiKb2ZChart
 
 End Class
 
-''' <summary>三期月別図表: 選んだ種類の名前の損益の行の、月ごとの当期(指定月まで)・前期の発生と、その平均</summary>
+''' <summary>三期月別図表: 選んだ種類の損益の行(名前、営業利益・経常利益は合計科目の要素識別ID で探す)の、月ごとの当期(指定月まで)・前期の発生と、その平均</summary>
 Public Class frmZaiKb2SankiTsukibetsu
     Inherits frmZaiKb2GraphBase
 
     ''' <summary>種類の名前(種類の並び)</summary>
     Private Shared ReadOnly KindNames As String() = {"売上高", "売上原価", "売上総利益", "販売費及び一般管理費", "営業利益", "経常利益", "仕入高", "製造原価", "人件費", "接待交際費"}
+
+    ''' <summary>損益の行を合計科目の要素識別IDで探す種類(06-52 と同じ): 営業利益・経常利益の行は顧問先の合計科目の表示名(営業損益・経常損益など)</summary>
+    Private Shared ReadOnly KindYosoShikibetsuIDs As New Dictionary(Of Integer, String) From {{4, "EigyoSonneki"}, {5, "KeijoSoneki"}}
 
     Friend cmbGraphKind As ComboBox
 
@@ -440,6 +443,8 @@ Public Class frmZaiKb2SankiTsukibetsu
         d.Data = New CZaiKb2SankiTsukibetsuData()
         d.TsukisuData = New Jalnorex.Ixvorio.Zai.Fw.UI.ServiceGateway.ZaiFwTsukisuCalcLogicGW().GetTsukiInfo(Me.UserContext, 1)
         Dim name As String = KindNames(CInt(kind))
+        Dim lineName As String = name
+        If KindYosoShikibetsuIDs.ContainsKey(CInt(kind)) Then lineName = New Jalnorex.Ixvorio.Zai.Fw.UI.ServiceGateway.ZaiFwGokeiKamokuLogicGW().GetGokeiKamokuDataByYosoShikibetsuID(Me.UserContext, KindYosoShikibetsuIDs(CInt(kind))).M_ZaiGokeiKamoku.Select(Function(g) g.HyojiName.Trim()).FirstOrDefault()
         Dim header As DataRow = d.Header.Tables(0).NewRow()
         header("ChartName") = name
         header("HyojiJigyoNendo") = Me.UserContext.Komonsaki.FromJigyoNendo
@@ -459,7 +464,7 @@ Public Class frmZaiKb2SankiTsukibetsu
             Dim amounts As New List(Of Decimal)()
             For m As Integer = 1 To months.Count
                 If source Is Nothing OrElse (source = "TogetsuTokiKingaku" AndAlso m > tsukisu) Then Continue For
-                Dim line As DataRow = months(m - 1).Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) Convert.ToString(r("KamokuName")).Trim() = name)
+                Dim line As DataRow = months(m - 1).Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) Convert.ToString(r("KamokuName")).Trim() = lineName)
                 If line Is Nothing OrElse IsDBNull(line(source)) Then Continue For
                 row("Kingaku" & m) = line(source)
                 amounts.Add(CDec(line(source)))

@@ -17,9 +17,9 @@ Public Class Kb2GraphJobTests
     <InlineData("mnuKb2SankiHikakuBsKosei", "ZaiKbSankiHikakuBsKoseiOutputEdit", False, Nothing, True)>
     <InlineData("mnuKb2SankiHikakuPlKosei", "ZaiKbSankiHikakuPlKoseiOutputEdit", True)>
     <InlineData("mnuKb2ZChart", "ZaiKbZChartOutputEdit", True)>
-    <InlineData("mnuKb2SankiTsukibetsu", "ZaiKbSankiTsukibetsuOutputEdit")>
+    <InlineData("mnuKb2SankiTsukibetsu", "ZaiKbSankiTsukibetsuOutputEdit", False, "【経常利益】", False, "経常利益")>
     <InlineData("mnuKb2GokiUriageRiekiKankei", "ZaiKbGokiUriageRiekiKankeiOutputEdit", True)>
-    Public Sub F9DrawsTheMonthsChartAndF10PrintsIt(menuID As String, editName As String, Optional period As Boolean = False, Optional line As String = Nothing, Optional dated As Boolean = False)
+    Public Sub F9DrawsTheMonthsChartAndF10PrintsIt(menuID As String, editName As String, Optional period As Boolean = False, Optional line As String = Nothing, Optional dated As Boolean = False, Optional kind As String = Nothing)
         Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
         Directory.CreateDirectory(dir)
         Dim before As String() = Directory.GetFiles(dir, editName & "-*")
@@ -32,6 +32,7 @@ Public Class Kb2GraphJobTests
                                 End Function)
         KcBasicCheckJobTests.WithSales(Sub() job.Run(menuID, Sub(screen)
                                                                  DirectCast(screen.Controls.Find("uclShiteiTsuki", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 9
+                                                                 If kind IsNot Nothing Then DirectCast(screen.Controls.Find("cmbGraphKind", True).Single(), ComboBox).SelectedItem = kind
                                                                  BMenuJob.Press(screen, 9)
                                                                  For Each chart As Object In Charts(screen)
                                                                      For Each series As Object In DirectCast(chart.Series, IEnumerable)
@@ -49,7 +50,8 @@ Public Class Kb2GraphJobTests
         Dim text As String = File.ReadAllText(Directory.GetFiles(dir, editName & "-*").Except(before).Single())
         Assert.Matches("Image0\d: \S", text)
         Assert.Contains("110,000", text)
-        ' A line the chart must show (the BS/PL chart: the net assets of the two-period balance sheet; 業績推移図: the profit lines).
+        ' A line the chart must show (the BS/PL chart: the net assets of the two-period balance sheet; 業績推移図: the profit lines;
+        ' 三期月別図表 with 経常利益 chosen: its title over the seeded total 経常損益, found by its element id, with the sale).
         If line IsNot Nothing Then Assert.Matches(line, text)
         ' A report whose header gives the period: the fiscal year's first and last day (4/1 to 3/31).
         If period Then Assert.Matches("FromJigyoNendoMM: 4\r?\n(?:.*\r?\n)*?.*FromJigyoNendoDD: 1\r?\n(?:.*\r?\n)*?.*ToJigyoNendoMM: 3\r?\n(?:.*\r?\n)*?.*ToJigyoNendoDD: 31", text)
