@@ -11,7 +11,10 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
     /// <summary>
     /// ZaiShKeisanShiireMeisaiOutputEdit：計算書（仕入明細）の1期間分。ZaiShKeisanKazeiShiireMeisaiOutputEditControl が
     /// 分割期間（bunkatsuKikan）ごとに作り、KeisanShiireKamotsuOutputMeisaiDs のその期間の表を明細に、見出しデータの1行目を
-    /// 見出し・合計に出力し、末尾に税率ごとの集計（ZaiShKeisanShiireMeisaiOutputEditSub）を置く。
+    /// 見出し・合計に出力し、末尾に税率ごとの集計（ZaiShKeisanShiireMeisaiOutputEditSub）を置く。列は課税売上対応（Kazei）・
+    /// 非課税売上対応（HiKazei）・共通対応（KazeiHiKazei）ごとに税抜取引・振替消費税（明細は税込取引から振り替えた消費税、028
+    /// ZaiShKeisanOutputCreateLogic の ZeikomiTorihikiFurikaeShohizei）・税込取引。合計行の消費税の欄は消費税額等（税抜取引の消費税も
+    /// 含む、028 ZaiShShohizeiCalcLogic の ShohizeigakutoKazei など）で、その上に見出しを置く。
     /// </summary>
     public partial class ZaiShKeisanShiireMeisaiOutputEdit : ZaiFwAREditBase
     {
@@ -67,6 +70,9 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
         private GrapeCity.ActiveReports.SectionReportModel.TextBox Page;
         private GrapeCity.ActiveReports.SectionReportModel.Label lblPage;
         private GrapeCity.ActiveReports.SectionReportModel.Label lblKamoku;
+        private GrapeCity.ActiveReports.SectionReportModel.Label lblKazei;
+        private GrapeCity.ActiveReports.SectionReportModel.Label lblHiKazei;
+        private GrapeCity.ActiveReports.SectionReportModel.Label lblKazeiHiKazei;
         private GrapeCity.ActiveReports.SectionReportModel.Label lblZeinukiTorihikiKazei;
         private GrapeCity.ActiveReports.SectionReportModel.Label lblShohizeiKazei;
         private GrapeCity.ActiveReports.SectionReportModel.Label lblZeikomiTorihikiKazei;
@@ -87,6 +93,9 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
         private GrapeCity.ActiveReports.SectionReportModel.TextBox ZeinukiTorihikiKazeiHiKaazei;
         private GrapeCity.ActiveReports.SectionReportModel.TextBox ShohizeiKazeiHiKazei;
         private GrapeCity.ActiveReports.SectionReportModel.TextBox ZeikomiTorihikiKazeiHiKazei;
+        private GrapeCity.ActiveReports.SectionReportModel.Label lblShohizeigakutoKazei;
+        private GrapeCity.ActiveReports.SectionReportModel.Label lblShohizeigakutoHiKazei;
+        private GrapeCity.ActiveReports.SectionReportModel.Label lblShohizeigakuto;
         private GrapeCity.ActiveReports.SectionReportModel.Label lblGokei;
         private GrapeCity.ActiveReports.SectionReportModel.TextBox ZeinukiTorihikiKazeiGokei;
         private GrapeCity.ActiveReports.SectionReportModel.TextBox ShohizeiKazeiGokei;
@@ -225,6 +234,9 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.Page = new GrapeCity.ActiveReports.SectionReportModel.TextBox();
             this.lblPage = new GrapeCity.ActiveReports.SectionReportModel.Label();
             this.lblKamoku = new GrapeCity.ActiveReports.SectionReportModel.Label();
+            this.lblKazei = new GrapeCity.ActiveReports.SectionReportModel.Label();
+            this.lblHiKazei = new GrapeCity.ActiveReports.SectionReportModel.Label();
+            this.lblKazeiHiKazei = new GrapeCity.ActiveReports.SectionReportModel.Label();
             this.lblZeinukiTorihikiKazei = new GrapeCity.ActiveReports.SectionReportModel.Label();
             this.lblShohizeiKazei = new GrapeCity.ActiveReports.SectionReportModel.Label();
             this.lblZeikomiTorihikiKazei = new GrapeCity.ActiveReports.SectionReportModel.Label();
@@ -245,6 +257,9 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.ZeinukiTorihikiKazeiHiKaazei = new GrapeCity.ActiveReports.SectionReportModel.TextBox();
             this.ShohizeiKazeiHiKazei = new GrapeCity.ActiveReports.SectionReportModel.TextBox();
             this.ZeikomiTorihikiKazeiHiKazei = new GrapeCity.ActiveReports.SectionReportModel.TextBox();
+            this.lblShohizeigakutoKazei = new GrapeCity.ActiveReports.SectionReportModel.Label();
+            this.lblShohizeigakutoHiKazei = new GrapeCity.ActiveReports.SectionReportModel.Label();
+            this.lblShohizeigakuto = new GrapeCity.ActiveReports.SectionReportModel.Label();
             this.lblGokei = new GrapeCity.ActiveReports.SectionReportModel.Label();
             this.ZeinukiTorihikiKazeiGokei = new GrapeCity.ActiveReports.SectionReportModel.TextBox();
             this.ShohizeiKazeiGokei = new GrapeCity.ActiveReports.SectionReportModel.TextBox();
@@ -261,8 +276,8 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             // 
             // PageHeader
             // 
-            this.PageHeader.Controls.AddRange(new GrapeCity.ActiveReports.SectionReportModel.ARControl[] { this.lblTitle, this.KomonsakiCode, this.KomonsakiName, this.FromGengo, this.FromYear, this.FromMonth, this.FromDay, this.lblKara, this.ToGengo, this.ToYear, this.ToMonth, this.ToDay, this.ShirekojoAnbun, this.KazeiUriageWariai, this.KazeiUriageRitsu, this.Page, this.lblPage, this.lblKamoku, this.lblZeinukiTorihikiKazei, this.lblShohizeiKazei, this.lblZeikomiTorihikiKazei, this.lblZeinukiTorihikiHiKaazei, this.lblShohizeiHiKazei, this.lblZeikomiTorihikiHiKazei, this.lblZeinukiTorihikiKazeiHiKaazei, this.lblShohizeiKazeiHiKazei, this.lblZeikomiTorihikiKazeiHiKazei });
-            this.PageHeader.Height = 1.3F;
+            this.PageHeader.Controls.AddRange(new GrapeCity.ActiveReports.SectionReportModel.ARControl[] { this.lblTitle, this.KomonsakiCode, this.KomonsakiName, this.FromGengo, this.FromYear, this.FromMonth, this.FromDay, this.lblKara, this.ToGengo, this.ToYear, this.ToMonth, this.ToDay, this.ShirekojoAnbun, this.KazeiUriageWariai, this.KazeiUriageRitsu, this.Page, this.lblPage, this.lblKamoku, this.lblKazei, this.lblHiKazei, this.lblKazeiHiKazei, this.lblZeinukiTorihikiKazei, this.lblShohizeiKazei, this.lblZeikomiTorihikiKazei, this.lblZeinukiTorihikiHiKaazei, this.lblShohizeiHiKazei, this.lblZeikomiTorihikiHiKazei, this.lblZeinukiTorihikiKazeiHiKaazei, this.lblShohizeiKazeiHiKazei, this.lblZeikomiTorihikiKazeiHiKazei });
+            this.PageHeader.Height = 1.5F;
             this.PageHeader.Name = "PageHeader";
             // 
             // Detail
@@ -274,8 +289,8 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             // 
             // ReportFooter
             // 
-            this.ReportFooter.Controls.AddRange(new GrapeCity.ActiveReports.SectionReportModel.ARControl[] { this.lblGokei, this.ZeinukiTorihikiKazeiGokei, this.ShohizeiKazeiGokei, this.ZeikomiTorihikiKazeiGokei, this.ZeinukiTorihikiHiKaazeiGokei, this.ShohizeiHiKazeiGokei, this.ZeikomiTorihikiHiKazeiGokei, this.ZeinukiTorihikiKazeiHiKaazeiGokei, this.ShohizeiKazeiHiKazeiGokei, this.ZeikomiTorihikiKazeiHiKazeiGokei, this.KojoShohizeigakuGokei, this.lblKojo, this.SubZeiritsu });
-            this.ReportFooter.Height = 0.8F;
+            this.ReportFooter.Controls.AddRange(new GrapeCity.ActiveReports.SectionReportModel.ARControl[] { this.lblShohizeigakutoKazei, this.lblShohizeigakutoHiKazei, this.lblShohizeigakuto, this.lblGokei, this.ZeinukiTorihikiKazeiGokei, this.ShohizeiKazeiGokei, this.ZeikomiTorihikiKazeiGokei, this.ZeinukiTorihikiHiKaazeiGokei, this.ShohizeiHiKazeiGokei, this.ZeikomiTorihikiHiKazeiGokei, this.ZeinukiTorihikiKazeiHiKaazeiGokei, this.ShohizeiKazeiHiKazeiGokei, this.ZeikomiTorihikiKazeiHiKazeiGokei, this.KojoShohizeigakuGokei, this.lblKojo, this.SubZeiritsu });
+            this.ReportFooter.Height = 1.0F;
             this.ReportFooter.Name = "ReportFooter";
             this.ReportFooter.CanGrow = true;
             // 
@@ -456,8 +471,38 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.lblKamoku.Name = "lblKamoku";
             this.lblKamoku.Style = "font-size: 9pt";
             this.lblKamoku.Text = "勘定科目";
-            this.lblKamoku.Top = 1.05F;
+            this.lblKamoku.Top = 1.25F;
             this.lblKamoku.Width = 2.4F;
+            // 
+            // lblKazei
+            // 
+            this.lblKazei.Height = 0.2F;
+            this.lblKazei.Left = 2.4F;
+            this.lblKazei.Name = "lblKazei";
+            this.lblKazei.Style = "font-size: 8pt; text-align: center";
+            this.lblKazei.Text = "課税売上対応";
+            this.lblKazei.Top = 1.05F;
+            this.lblKazei.Width = 2.868F;
+            // 
+            // lblHiKazei
+            // 
+            this.lblHiKazei.Height = 0.2F;
+            this.lblHiKazei.Left = 5.268F;
+            this.lblHiKazei.Name = "lblHiKazei";
+            this.lblHiKazei.Style = "font-size: 8pt; text-align: center";
+            this.lblHiKazei.Text = "非課税売上対応";
+            this.lblHiKazei.Top = 1.05F;
+            this.lblHiKazei.Width = 2.868F;
+            // 
+            // lblKazeiHiKazei
+            // 
+            this.lblKazeiHiKazei.Height = 0.2F;
+            this.lblKazeiHiKazei.Left = 8.136F;
+            this.lblKazeiHiKazei.Name = "lblKazeiHiKazei";
+            this.lblKazeiHiKazei.Style = "font-size: 8pt; text-align: center";
+            this.lblKazeiHiKazei.Text = "共通対応";
+            this.lblKazeiHiKazei.Top = 1.05F;
+            this.lblKazeiHiKazei.Width = 2.868F;
             // 
             // lblZeinukiTorihikiKazei
             // 
@@ -465,8 +510,8 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.lblZeinukiTorihikiKazei.Left = 2.4F;
             this.lblZeinukiTorihikiKazei.Name = "lblZeinukiTorihikiKazei";
             this.lblZeinukiTorihikiKazei.Style = "font-size: 8pt; text-align: center";
-            this.lblZeinukiTorihikiKazei.Text = "課税 税抜";
-            this.lblZeinukiTorihikiKazei.Top = 1.05F;
+            this.lblZeinukiTorihikiKazei.Text = "税抜取引";
+            this.lblZeinukiTorihikiKazei.Top = 1.25F;
             this.lblZeinukiTorihikiKazei.Width = 0.956F;
             // 
             // lblShohizeiKazei
@@ -475,8 +520,8 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.lblShohizeiKazei.Left = 3.356F;
             this.lblShohizeiKazei.Name = "lblShohizeiKazei";
             this.lblShohizeiKazei.Style = "font-size: 8pt; text-align: center";
-            this.lblShohizeiKazei.Text = "課税 消費税";
-            this.lblShohizeiKazei.Top = 1.05F;
+            this.lblShohizeiKazei.Text = "振替消費税";
+            this.lblShohizeiKazei.Top = 1.25F;
             this.lblShohizeiKazei.Width = 0.956F;
             // 
             // lblZeikomiTorihikiKazei
@@ -485,8 +530,8 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.lblZeikomiTorihikiKazei.Left = 4.312F;
             this.lblZeikomiTorihikiKazei.Name = "lblZeikomiTorihikiKazei";
             this.lblZeikomiTorihikiKazei.Style = "font-size: 8pt; text-align: center";
-            this.lblZeikomiTorihikiKazei.Text = "課税 税込";
-            this.lblZeikomiTorihikiKazei.Top = 1.05F;
+            this.lblZeikomiTorihikiKazei.Text = "税込取引";
+            this.lblZeikomiTorihikiKazei.Top = 1.25F;
             this.lblZeikomiTorihikiKazei.Width = 0.956F;
             // 
             // lblZeinukiTorihikiHiKaazei
@@ -495,8 +540,8 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.lblZeinukiTorihikiHiKaazei.Left = 5.268F;
             this.lblZeinukiTorihikiHiKaazei.Name = "lblZeinukiTorihikiHiKaazei";
             this.lblZeinukiTorihikiHiKaazei.Style = "font-size: 8pt; text-align: center";
-            this.lblZeinukiTorihikiHiKaazei.Text = "非課税 税抜";
-            this.lblZeinukiTorihikiHiKaazei.Top = 1.05F;
+            this.lblZeinukiTorihikiHiKaazei.Text = "税抜取引";
+            this.lblZeinukiTorihikiHiKaazei.Top = 1.25F;
             this.lblZeinukiTorihikiHiKaazei.Width = 0.956F;
             // 
             // lblShohizeiHiKazei
@@ -505,8 +550,8 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.lblShohizeiHiKazei.Left = 6.224F;
             this.lblShohizeiHiKazei.Name = "lblShohizeiHiKazei";
             this.lblShohizeiHiKazei.Style = "font-size: 8pt; text-align: center";
-            this.lblShohizeiHiKazei.Text = "非課税 消費税";
-            this.lblShohizeiHiKazei.Top = 1.05F;
+            this.lblShohizeiHiKazei.Text = "振替消費税";
+            this.lblShohizeiHiKazei.Top = 1.25F;
             this.lblShohizeiHiKazei.Width = 0.956F;
             // 
             // lblZeikomiTorihikiHiKazei
@@ -515,8 +560,8 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.lblZeikomiTorihikiHiKazei.Left = 7.18F;
             this.lblZeikomiTorihikiHiKazei.Name = "lblZeikomiTorihikiHiKazei";
             this.lblZeikomiTorihikiHiKazei.Style = "font-size: 8pt; text-align: center";
-            this.lblZeikomiTorihikiHiKazei.Text = "非課税 税込";
-            this.lblZeikomiTorihikiHiKazei.Top = 1.05F;
+            this.lblZeikomiTorihikiHiKazei.Text = "税込取引";
+            this.lblZeikomiTorihikiHiKazei.Top = 1.25F;
             this.lblZeikomiTorihikiHiKazei.Width = 0.956F;
             // 
             // lblZeinukiTorihikiKazeiHiKaazei
@@ -525,8 +570,8 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.lblZeinukiTorihikiKazeiHiKaazei.Left = 8.136F;
             this.lblZeinukiTorihikiKazeiHiKaazei.Name = "lblZeinukiTorihikiKazeiHiKaazei";
             this.lblZeinukiTorihikiKazeiHiKaazei.Style = "font-size: 8pt; text-align: center";
-            this.lblZeinukiTorihikiKazeiHiKaazei.Text = "合計 税抜";
-            this.lblZeinukiTorihikiKazeiHiKaazei.Top = 1.05F;
+            this.lblZeinukiTorihikiKazeiHiKaazei.Text = "税抜取引";
+            this.lblZeinukiTorihikiKazeiHiKaazei.Top = 1.25F;
             this.lblZeinukiTorihikiKazeiHiKaazei.Width = 0.956F;
             // 
             // lblShohizeiKazeiHiKazei
@@ -535,8 +580,8 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.lblShohizeiKazeiHiKazei.Left = 9.092F;
             this.lblShohizeiKazeiHiKazei.Name = "lblShohizeiKazeiHiKazei";
             this.lblShohizeiKazeiHiKazei.Style = "font-size: 8pt; text-align: center";
-            this.lblShohizeiKazeiHiKazei.Text = "合計 消費税";
-            this.lblShohizeiKazeiHiKazei.Top = 1.05F;
+            this.lblShohizeiKazeiHiKazei.Text = "振替消費税";
+            this.lblShohizeiKazeiHiKazei.Top = 1.25F;
             this.lblShohizeiKazeiHiKazei.Width = 0.956F;
             // 
             // lblZeikomiTorihikiKazeiHiKazei
@@ -545,8 +590,8 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.lblZeikomiTorihikiKazeiHiKazei.Left = 10.048F;
             this.lblZeikomiTorihikiKazeiHiKazei.Name = "lblZeikomiTorihikiKazeiHiKazei";
             this.lblZeikomiTorihikiKazeiHiKazei.Style = "font-size: 8pt; text-align: center";
-            this.lblZeikomiTorihikiKazeiHiKazei.Text = "合計 税込";
-            this.lblZeikomiTorihikiKazeiHiKazei.Top = 1.05F;
+            this.lblZeikomiTorihikiKazeiHiKazei.Text = "税込取引";
+            this.lblZeikomiTorihikiKazeiHiKazei.Top = 1.25F;
             this.lblZeikomiTorihikiKazeiHiKazei.Width = 0.956F;
             // 
             // KamokuCode
@@ -659,6 +704,36 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.ZeikomiTorihikiKazeiHiKazei.Top = 0F;
             this.ZeikomiTorihikiKazeiHiKazei.Width = 0.956F;
             // 
+            // lblShohizeigakutoKazei
+            // 
+            this.lblShohizeigakutoKazei.Height = 0.2F;
+            this.lblShohizeigakutoKazei.Left = 3.356F;
+            this.lblShohizeigakutoKazei.Name = "lblShohizeigakutoKazei";
+            this.lblShohizeigakutoKazei.Style = "font-size: 8pt; text-align: center";
+            this.lblShohizeigakutoKazei.Text = "消費税額等";
+            this.lblShohizeigakutoKazei.Top = 0F;
+            this.lblShohizeigakutoKazei.Width = 0.956F;
+            // 
+            // lblShohizeigakutoHiKazei
+            // 
+            this.lblShohizeigakutoHiKazei.Height = 0.2F;
+            this.lblShohizeigakutoHiKazei.Left = 6.224F;
+            this.lblShohizeigakutoHiKazei.Name = "lblShohizeigakutoHiKazei";
+            this.lblShohizeigakutoHiKazei.Style = "font-size: 8pt; text-align: center";
+            this.lblShohizeigakutoHiKazei.Text = "消費税額等";
+            this.lblShohizeigakutoHiKazei.Top = 0F;
+            this.lblShohizeigakutoHiKazei.Width = 0.956F;
+            // 
+            // lblShohizeigakuto
+            // 
+            this.lblShohizeigakuto.Height = 0.2F;
+            this.lblShohizeigakuto.Left = 9.092F;
+            this.lblShohizeigakuto.Name = "lblShohizeigakuto";
+            this.lblShohizeigakuto.Style = "font-size: 8pt; text-align: center";
+            this.lblShohizeigakuto.Text = "消費税額等";
+            this.lblShohizeigakuto.Top = 0F;
+            this.lblShohizeigakuto.Width = 0.956F;
+            // 
             // lblGokei
             // 
             this.lblGokei.Height = 0.2F;
@@ -666,7 +741,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.lblGokei.Name = "lblGokei";
             this.lblGokei.Style = "font-size: 9pt";
             this.lblGokei.Text = "合　計";
-            this.lblGokei.Top = 0F;
+            this.lblGokei.Top = 0.2F;
             this.lblGokei.Width = 2.4F;
             // 
             // ZeinukiTorihikiKazeiGokei
@@ -676,7 +751,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.ZeinukiTorihikiKazeiGokei.Name = "ZeinukiTorihikiKazeiGokei";
             this.ZeinukiTorihikiKazeiGokei.Style = "text-align: right";
             this.ZeinukiTorihikiKazeiGokei.Text = "";
-            this.ZeinukiTorihikiKazeiGokei.Top = 0F;
+            this.ZeinukiTorihikiKazeiGokei.Top = 0.2F;
             this.ZeinukiTorihikiKazeiGokei.Width = 0.956F;
             // 
             // ShohizeiKazeiGokei
@@ -686,7 +761,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.ShohizeiKazeiGokei.Name = "ShohizeiKazeiGokei";
             this.ShohizeiKazeiGokei.Style = "text-align: right";
             this.ShohizeiKazeiGokei.Text = "";
-            this.ShohizeiKazeiGokei.Top = 0F;
+            this.ShohizeiKazeiGokei.Top = 0.2F;
             this.ShohizeiKazeiGokei.Width = 0.956F;
             // 
             // ZeikomiTorihikiKazeiGokei
@@ -696,7 +771,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.ZeikomiTorihikiKazeiGokei.Name = "ZeikomiTorihikiKazeiGokei";
             this.ZeikomiTorihikiKazeiGokei.Style = "text-align: right";
             this.ZeikomiTorihikiKazeiGokei.Text = "";
-            this.ZeikomiTorihikiKazeiGokei.Top = 0F;
+            this.ZeikomiTorihikiKazeiGokei.Top = 0.2F;
             this.ZeikomiTorihikiKazeiGokei.Width = 0.956F;
             // 
             // ZeinukiTorihikiHiKaazeiGokei
@@ -706,7 +781,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.ZeinukiTorihikiHiKaazeiGokei.Name = "ZeinukiTorihikiHiKaazeiGokei";
             this.ZeinukiTorihikiHiKaazeiGokei.Style = "text-align: right";
             this.ZeinukiTorihikiHiKaazeiGokei.Text = "";
-            this.ZeinukiTorihikiHiKaazeiGokei.Top = 0F;
+            this.ZeinukiTorihikiHiKaazeiGokei.Top = 0.2F;
             this.ZeinukiTorihikiHiKaazeiGokei.Width = 0.956F;
             // 
             // ShohizeiHiKazeiGokei
@@ -716,7 +791,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.ShohizeiHiKazeiGokei.Name = "ShohizeiHiKazeiGokei";
             this.ShohizeiHiKazeiGokei.Style = "text-align: right";
             this.ShohizeiHiKazeiGokei.Text = "";
-            this.ShohizeiHiKazeiGokei.Top = 0F;
+            this.ShohizeiHiKazeiGokei.Top = 0.2F;
             this.ShohizeiHiKazeiGokei.Width = 0.956F;
             // 
             // ZeikomiTorihikiHiKazeiGokei
@@ -726,7 +801,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.ZeikomiTorihikiHiKazeiGokei.Name = "ZeikomiTorihikiHiKazeiGokei";
             this.ZeikomiTorihikiHiKazeiGokei.Style = "text-align: right";
             this.ZeikomiTorihikiHiKazeiGokei.Text = "";
-            this.ZeikomiTorihikiHiKazeiGokei.Top = 0F;
+            this.ZeikomiTorihikiHiKazeiGokei.Top = 0.2F;
             this.ZeikomiTorihikiHiKazeiGokei.Width = 0.956F;
             // 
             // ZeinukiTorihikiKazeiHiKaazeiGokei
@@ -736,7 +811,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.ZeinukiTorihikiKazeiHiKaazeiGokei.Name = "ZeinukiTorihikiKazeiHiKaazeiGokei";
             this.ZeinukiTorihikiKazeiHiKaazeiGokei.Style = "text-align: right";
             this.ZeinukiTorihikiKazeiHiKaazeiGokei.Text = "";
-            this.ZeinukiTorihikiKazeiHiKaazeiGokei.Top = 0F;
+            this.ZeinukiTorihikiKazeiHiKaazeiGokei.Top = 0.2F;
             this.ZeinukiTorihikiKazeiHiKaazeiGokei.Width = 0.956F;
             // 
             // ShohizeiKazeiHiKazeiGokei
@@ -746,7 +821,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.ShohizeiKazeiHiKazeiGokei.Name = "ShohizeiKazeiHiKazeiGokei";
             this.ShohizeiKazeiHiKazeiGokei.Style = "text-align: right";
             this.ShohizeiKazeiHiKazeiGokei.Text = "";
-            this.ShohizeiKazeiHiKazeiGokei.Top = 0F;
+            this.ShohizeiKazeiHiKazeiGokei.Top = 0.2F;
             this.ShohizeiKazeiHiKazeiGokei.Width = 0.956F;
             // 
             // ZeikomiTorihikiKazeiHiKazeiGokei
@@ -756,7 +831,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.ZeikomiTorihikiKazeiHiKazeiGokei.Name = "ZeikomiTorihikiKazeiHiKazeiGokei";
             this.ZeikomiTorihikiKazeiHiKazeiGokei.Style = "text-align: right";
             this.ZeikomiTorihikiKazeiHiKazeiGokei.Text = "";
-            this.ZeikomiTorihikiKazeiHiKazeiGokei.Top = 0F;
+            this.ZeikomiTorihikiKazeiHiKazeiGokei.Top = 0.2F;
             this.ZeikomiTorihikiKazeiHiKazeiGokei.Width = 0.956F;
             // 
             // KojoShohizeigakuGokei
@@ -766,7 +841,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.KojoShohizeigakuGokei.Name = "KojoShohizeigakuGokei";
             this.KojoShohizeigakuGokei.Style = "text-align: right";
             this.KojoShohizeigakuGokei.Text = "";
-            this.KojoShohizeigakuGokei.Top = 0.25F;
+            this.KojoShohizeigakuGokei.Top = 0.45F;
             this.KojoShohizeigakuGokei.Width = 0.956F;
             // 
             // lblKojo
@@ -776,7 +851,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.lblKojo.Name = "lblKojo";
             this.lblKojo.Style = "font-size: 9pt";
             this.lblKojo.Text = "控除対象仕入税額";
-            this.lblKojo.Top = 0.25F;
+            this.lblKojo.Top = 0.45F;
             this.lblKojo.Width = 0.956F;
             // 
             // SubZeiritsu
@@ -784,7 +859,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             this.SubZeiritsu.Height = 0.2F;
             this.SubZeiritsu.Left = 0F;
             this.SubZeiritsu.Name = "SubZeiritsu";
-            this.SubZeiritsu.Top = 0.55F;
+            this.SubZeiritsu.Top = 0.75F;
             this.SubZeiritsu.Width = 11.0F;
             // 
             // ZaiShKeisanShiireMeisaiOutputEdit

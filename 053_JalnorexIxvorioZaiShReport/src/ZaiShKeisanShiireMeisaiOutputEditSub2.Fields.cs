@@ -2483,46 +2483,135 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
         #endregion
 
         /// <summary>
-        /// Places each section's rate summary in rows and columns, read off the names the Format handlers fill: a row for
-        /// the taxable (Kazei), the non-taxable (Hikazei) and the combined figures, each rate (Zeiritsu1, 2, ...) at the
-        /// left of its row with the row's label beside it, and a column each for the tax-excluded (Zeinuki), tax-included
-        /// (Zeikomi) and tax (Shohizei) amounts, the totals (...Gokei), the tax totals (...ShohizeiGokei) and the
-        /// imported goods' national tax (Kokuzei). The section is as high as its rows. The headings (lbl...Zeikomi1 and the
-        /// like), whose texts no piece holds, stay where they are.
+        /// Places each section's rate summary in rows and columns, read off the names the Format handlers fill (028
+        /// ZaiShKeisanOutputCreateLogic, the totals row of the rate): a row each for the purchases for taxable sales
+        /// (Kazei, 課税売上対応), for non-taxable sales (Hikazei, 非課税売上対応) and for both (the names without either,
+        /// 共通対応), each with its label (lbl...1 to 3) at the left; a column each for the group's tax-excluded entries
+        /// (Zeinuki, 税抜取引), tax-included entries (Zeikomi, 税込取引) and its tax (Shohizei: the tax taken out of the
+        /// tax-included entries with the tax of the tax-excluded ones, 消費税額等), then the totals of the purchase kind
+        /// (...Gokei: the tax-included amount, the tax-excluded one of imported goods, the payments of specified purchases),
+        /// its tax at the national rate (...ShohizeiGokei) and the imported goods' national tax (Kokuzei); the detail's
+        /// deductible tax (KojoShohizeiGaku) in the tax's column under its own heading (lblKojoShohizei1). Above the rows a
+        /// heading row: the section's rate (...Zeiritsu1) and its caption (lbl...Gokei1, Label1), the headings of the
+        /// columns (lbl...Zeikomi1 / Zeinuki1 / Shiharaitaika1 over the totals, lbl...Shohizei1 over the tax, each with its
+        /// rate beside it: the national rate, ...Zeiritsu3, or 2 where a section has no 3, beside the tax), and, where the
+        /// section has the group columns, their headings. The section is as high as its rows.
         /// </summary>
         private void LayOutRows()
         {
             const float rowHeight = 0.2F;
+            const float labelLeft = 0.55F, columnLeft = 1.55F, columnWidth = 0.95F, headingWidth = 0.55F;
+            System.Collections.Generic.Dictionary<string, string> captions = new System.Collections.Generic.Dictionary<string, string>
+            {
+                { "Shiire", "課税仕入合計" }, { "Henkan", "仕入返還等合計" }, { "Tanaoroshi", "棚卸調整合計" }, { "Kamotsu", "合計" },
+                { "Kojo80", "80%控除合計" }, { "Henkan80", "80%返還等合計" }, { "Kojo50", "50%控除合計" }, { "Henkan50", "50%返還等合計" },
+                { "Kojo70", "70%控除合計" }, { "Henkan70", "70%返還等合計" }, { "Kojo30", "30%控除合計" }, { "Henkan30", "30%返還等合計" }
+            };
+            string[] rowLabels = { "課税売上対応", "非課税売上対応", "共通対応" };
+            string[] groupHeadings = { "税抜取引", "税込取引", "消費税額等" };
             foreach (GrapeCity.ActiveReports.SectionReportModel.Section section in this.Sections)
             {
                 int rows = 0;
-                bool split = false;
+                bool split = false, group = false, nationalThree = false;
                 foreach (GrapeCity.ActiveReports.SectionReportModel.ARControl control in section.Controls)
                 {
                     split = split || control.Name.Contains("Kazei");
+                    group = group || System.Text.RegularExpressions.Regex.IsMatch(control.Name, "[a-z](Zeinuki|Zeikomi|Shohizei)$") && !control.Name.StartsWith("lbl");
+                    nationalThree = nationalThree || control.Name.EndsWith("Zeiritsu3");
                 }
-                foreach (GrapeCity.ActiveReports.SectionReportModel.ARControl control in section.Controls)
+                System.Collections.Generic.List<GrapeCity.ActiveReports.SectionReportModel.ARControl> controls = new System.Collections.Generic.List<GrapeCity.ActiveReports.SectionReportModel.ARControl>();
+                foreach (GrapeCity.ActiveReports.SectionReportModel.ARControl control in section.Controls) controls.Add(control);
+                if (group)
+                {
+                    for (int c = 0; c < 3; c++)
+                    {
+                        GrapeCity.ActiveReports.SectionReportModel.Label added = new GrapeCity.ActiveReports.SectionReportModel.Label();
+                        added.Name = section.Name + "Heading" + c;
+                        added.Text = groupHeadings[c];
+                        added.Style = "font-size: 8pt; text-align: center";
+                        added.Height = rowHeight;
+                        added.Top = 0F;
+                        added.Left = columnLeft + c * columnWidth;
+                        added.Width = columnWidth;
+                        section.Controls.Add(added);
+                    }
+                }
+                foreach (GrapeCity.ActiveReports.SectionReportModel.ARControl control in controls)
                 {
                     if (control is GrapeCity.ActiveReports.SectionReportModel.Line) continue;
                     string name = control.Name;
                     System.Text.RegularExpressions.Match rate = System.Text.RegularExpressions.Regex.Match(name, @"Zeiritsu(\d)$");
                     System.Text.RegularExpressions.Match label = System.Text.RegularExpressions.Regex.Match(name, @"^lbl[A-Za-z]+\d*?(\d)$");
-                    int row, column;
+                    System.Text.RegularExpressions.Match head = System.Text.RegularExpressions.Regex.Match(name, "^lbl([A-Za-z]+?(?:80|50|70|30)?)(Zeikomi|Zeinuki|Shiharaitaika|Shohizei|Kokuzei|Gokei)1$");
+                    GrapeCity.ActiveReports.SectionReportModel.Label text = control as GrapeCity.ActiveReports.SectionReportModel.Label;
+                    int row;
+                    float left, width;
                     if (rate.Success || name == "Zeiritsu")
                     {
-                        row = rate.Success ? int.Parse(rate.Groups[1].Value) - 1 : 0;
-                        column = -2;
+                        // The section's rate heads its row of headings; the national rate stands beside the tax heading,
+                        // the rate again beside the totals' heading (the fourth of imported goods beside the national tax).
+                        int n = rate.Success ? int.Parse(rate.Groups[1].Value) : 3;
+                        int column = n == 1 ? -1 : n == 4 ? 5 : (n == 3 || !nationalThree) ? 4 : 3;
+                        row = 0;
+                        left = column < 0 ? 0F : columnLeft + column * columnWidth + headingWidth;
+                        width = column < 0 ? labelLeft : columnWidth - headingWidth;
                     }
-                    else if (control is GrapeCity.ActiveReports.SectionReportModel.Label)
+                    else if (head.Success)
                     {
-                        // The row labels (lblShiire1..3); the headings stay where they are.
-                        if (!label.Success || System.Text.RegularExpressions.Regex.IsMatch(name, "(Zeikomi|Zeinuki|Shohizei|Shohizeigaku|Gokei|Kokuzei|Shiharaitaika)1$")) continue;
-                        row = int.Parse(label.Groups[1].Value) - 1;
-                        column = -1;
+                        string kind = head.Groups[2].Value;
+                        row = 0;
+                        int column = kind == "Gokei" ? -1 : kind == "Shohizei" ? 4 : kind == "Kokuzei" ? 5 : 3;
+                        if (kind == "Gokei") text.Text = captions[head.Groups[1].Value];
+                        else text.Text = kind == "Zeikomi" ? "税込金額" : kind == "Zeinuki" ? "税抜金額" : kind == "Shiharaitaika" ? "支払対価の額" : kind == "Shohizei" ? "消費税額" : "国税";
+                        bool caption = kind == "Gokei" && name.Contains("Kamotsu");
+                        left = column < 0 ? (caption ? labelLeft + 0.5F : labelLeft) : columnLeft + column * columnWidth;
+                        width = column < 0 ? (caption ? 0.5F : columnWidth + 0.05F) : headingWidth;
+                        if (kind == "Shiharaitaika")
+                        {
+                            // Specified purchases and their returns have no group columns and no caption: their payments'
+                            // heading names the section, over the empty columns to its left.
+                            text.Text = (name.Contains("Tokuhen") ? "特定課税仕入の返還等　" : "特定課税仕入　") + text.Text;
+                            text.Style = "font-size: 8pt; text-align: right";
+                            left = columnLeft;
+                            width = 3 * columnWidth + headingWidth;
+                        }
+                    }
+                    else if (name == "Label1")
+                    {
+                        // Imported goods' caption, before its 合計.
+                        text.Text = "課税貨物";
+                        row = 0;
+                        left = labelLeft;
+                        width = 0.5F;
+                    }
+                    else if (text != null && label.Success && name.StartsWith("lbl") && !name.StartsWith("lblKojoShohizei") && !name.StartsWith("lblKei") && !name.StartsWith("lblVersion") || name == "Label20" || name == "Label21")
+                    {
+                        // The row labels (lblShiire1..3; Label20 and 21 for the returns of specified purchases).
+                        row = name == "Label20" ? 0 : name == "Label21" ? 1 : int.Parse(label.Groups[1].Value) - 1;
+                        text.Text = rowLabels[row];
+                        row += 1;
+                        left = labelLeft;
+                        width = columnWidth + 0.05F;
+                    }
+                    else if (name == "lblKojoShohizeigaku1")
+                    {
+                        text.Text = "控除対象仕入税額";
+                        row = 1;
+                        left = labelLeft;
+                        width = columnWidth + 0.05F;
+                    }
+                    else if (text != null)
+                    {
+                        // The detail's other labels (lblKojoShohizei1 and 2, lblKei, lblVersion_11_1_3): no part says what
+                        // they read, so they are not printed.
+                        text.Visible = false;
+                        continue;
                     }
                     else
                     {
-                        // A section of one line of figures (the detail's deductible tax) keeps it in its first row.
+                        // A section of one line of figures (the detail's deductible tax) keeps it in its first row
+                        // under the headings.
+                        int column;
                         if (name.Contains("KazeiHiKazei")) row = 2;
                         else if (name.Contains("Hikazei") || name.Contains("HiKazei")) row = 1;
                         else if (name.Contains("Kazei")) row = 0;
@@ -2534,10 +2623,13 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
                         else if (name.EndsWith("Zeikomi")) column = 1;
                         else if (name.EndsWith("Zeinuki")) column = 0;
                         else continue;
+                        row += 1;
+                        left = columnLeft + column * columnWidth;
+                        width = columnWidth;
                     }
                     control.Top = row * rowHeight;
-                    control.Left = column == -2 ? 0F : column == -1 ? 0.65F : 1.3F + column * 1.0F;
-                    control.Width = column < 0 ? 0.65F : 1.0F;
+                    control.Left = left;
+                    control.Width = width;
                     rows = System.Math.Max(rows, row + 1);
                 }
                 if (rows > 0) section.Height = rows * rowHeight;

@@ -83,13 +83,21 @@ Public Class ShTaxSheetJobTests
         Assert.Equal({"TotalKingaku: 110,000", "TotalKingakuGokei: 110,000", "TotalKingaku: 22,000", "TotalKingakuGokei: 22,000"}, totals)
     End Sub
 
-    ''' <summary>03-32 計算内訳表 after the same vouchers: the purchases' rate summary (仕入明細) sets the purchase's figures on its
-    ''' taxable row side by side, in the order of its columns (税抜 22,000, 消費税 2,200, 税込合計 24,200, its national tax 1,716).</summary>
+    ''' <summary>03-32 計算内訳表 after the same vouchers: the purchases' page (仕入明細) heads its columns with what the logic fills:
+    ''' the purchase (611, entered tax-excluded) shows 0 under 振替消費税 (the tax taken out of tax-included entries) and the total row
+    ''' 2,200 under its own caption 消費税額等; the rate summary sets the purchase's figures on its 課税売上対応 row side by side, in
+    ''' the order of its columns (税抜取引 22,000, 消費税額等 2,200, 税込金額 24,200, 消費税額 at the national rate 1,716).</summary>
     <Fact>
     Public Sub TheCalculationSheetsRateSummaryStandsInColumns()
         Dim text As String = PrintedAfterASaleAndAPurchase("mnuShKeisanOutput", "ZaiShKeisanKazeiHyojunOutputEditControl")
         Assert.Matches(New Regex("\[y=\s*([\d.]+) x=\s*([\d.]+) [^\]]*\] TextBox ShiireKazeiZeinuki: 22,000\r?\n(?:\s*\[y=\s*\1 .*\r?\n)*?\s*\[y=\s*\1 x=\s*(?!\2 )([\d.]+) [^\]]*\] TextBox ShiireKazeiShohizei: 2,200\r?\n" &
                                  "(?:\s*\[y=\s*\1 .*\r?\n)*?\s*\[y=\s*\1 x=\s*(?!\3 )[\d.]+ [^\]]*\] TextBox ShiireKazeiZeikomiGokei: 24,200\r?\n(?:\s*\[y=\s*\1 .*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox ShiireKazeiShohizeiGokei: 1,716\r?\n"), text)
+        ' The headings over the columns (a label at the value's x, above it) and the summary row's label.
+        For Each pair As String() In {({"振替消費税", "ShohizeiKazei: 0"}), ({"消費税額等", "ShohizeiKazeiGokei: 2,200"}), ({"消費税額等", "ShiireKazeiShohizei: 2,200"}),
+                                      ({"税抜取引", "ShiireKazeiZeinuki: 22,000"}), ({"税込金額", "ShiireKazeiZeikomiGokei: 24,200"}), ({"消費税額", "ShiireKazeiShohizeiGokei: 1,716"})}
+            Assert.Matches(New Regex("\[y=\s*[\d.]+ x=\s*([\d.]+) [^\]]*\] Label \w+: " & pair(0) & "\r?\n(?:.*\r?\n)*?\s*\[y=\s*[\d.]+ x=\s*\1 [^\]]*\] TextBox " & pair(1) & "\r?\n"), text)
+        Next
+        Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] Label \w+: 課税売上対応\r?\n(?:\s*\[y=\s*\1 .*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox ShiireKazeiZeinuki: 22,000\r?\n"), text)
     End Sub
 
     ''' <summary>03-42 証憑保存帳 after the same vouchers: F9 prints the purchase (課税仕入, 611 from 131, 22,000), not the sale.</summary>
