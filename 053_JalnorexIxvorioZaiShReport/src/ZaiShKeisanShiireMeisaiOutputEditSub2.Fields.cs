@@ -2548,10 +2548,10 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
                     float left, width;
                     if (rate.Success || name == "Zeiritsu")
                     {
-                        // The section's rate heads its row of headings; the national rate stands beside the tax heading,
-                        // the rate again beside the totals' heading (the fourth of imported goods beside the national tax).
+                        // The section's rate heads its row of headings (imported goods give it twice, 1 and 4); the national
+                        // rate stands beside the tax heading, the rate again beside the totals' heading.
                         int n = rate.Success ? int.Parse(rate.Groups[1].Value) : 3;
-                        int column = n == 1 ? -1 : n == 4 ? 5 : (n == 3 || !nationalThree) ? 4 : 3;
+                        int column = n == 1 || n == 4 ? -1 : (n == 3 || !nationalThree) ? 4 : 3;
                         row = 0;
                         left = column < 0 ? 0F : columnLeft + column * columnWidth + headingWidth;
                         width = column < 0 ? labelLeft : columnWidth - headingWidth;
@@ -2565,7 +2565,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
                         else text.Text = kind == "Zeikomi" ? "税込金額" : kind == "Zeinuki" ? "税抜金額" : kind == "Shiharaitaika" ? "支払対価の額" : kind == "Shohizei" ? "消費税額" : "国税";
                         bool caption = kind == "Gokei" && name.Contains("Kamotsu");
                         left = column < 0 ? (caption ? labelLeft + 0.5F : labelLeft) : columnLeft + column * columnWidth;
-                        width = column < 0 ? (caption ? 0.5F : columnWidth + 0.05F) : headingWidth;
+                        width = column < 0 ? (caption ? 0.5F : columnWidth + 0.05F) : kind == "Kokuzei" ? columnWidth : headingWidth;
                         if (kind == "Shiharaitaika")
                         {
                             // Specified purchases and their returns have no group columns and no caption: their payments'
