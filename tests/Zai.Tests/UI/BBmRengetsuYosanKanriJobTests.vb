@@ -63,7 +63,7 @@ Public Class BBmRengetsuYosanKanriJobTests
     ''' 05-31/05-32 store them, 支払手数料 allocated by basis 1 (配賦率指定) at 100 % as 05-35 stores it (a fraction, 1), and an
     ''' April voucher of 20,000 on 961 typed on 02-31 and saved as the screen closes (no balance typed on 05-37: the save keeps
     ''' the department balances, which 05-54 looks for, from the vouchers). April typed, PDF chosen, F9 prints 支払手数料 with
-    ''' 961's own 20,000 and the 20,000 allocated to 962, each at 100 %, and the profit totals (営業損益) at -20,000.
+    ''' 961's own 20,000 and the 20,000 allocated to 962, each at 100 %, and the profit totals (営業損益) at △20,000, the seeded output style's sign.
     ''' </summary>
     <Fact>
     Public Sub AllocationStatementPrintsTheCommonCostAndItsAllocation()
@@ -109,7 +109,7 @@ Public Class BBmRengetsuYosanKanriJobTests
             Assert.Contains(shown, text)
         Next
         ' the profit totals lowered by the cost (they rose by it while the seed gave the cost totals the sign P)
-        Assert.Matches("KamokuName: 営業損益\r?\n(?:(?!.*KamokuName).*\r?\n)*?.*Kingaku2: -20,000", text)
+        Assert.Matches("KamokuName: 営業損益\r?\n(?:(?!.*KamokuName).*\r?\n)*?.*Kingaku2: △20,000", text)
     End Sub
 
     ''' <summary>
@@ -119,8 +119,8 @@ Public Class BBmRengetsuYosanKanriJobTests
     ''' 販売費及び一般管理費 holds the 20,000 allocated, printed under it as (内共通費配賦額), and its 営業損益 is lowered by it.
     ''' </summary>
     <Theory>
-    <InlineData("mnuBmSonnekiOutput", "ZaiBmSonnekiOutputEditControl", True, "KamokuName: 販売費及び一般管理費\n(?:(?!.*KamokuName).*\n)*?.*RuikeiKingaku2: 20,000\n(?:.*\n)*?.*KamokuName: \(内共通費配賦額\)\n(?:(?!.*KamokuName).*\n)*?.*RuikeiKingaku2: 20,000\n(?:.*\n)*?.*KamokuName: 営業損益\n(?:(?!.*KamokuName).*\n)*?.*RuikeiKingaku2: -20,000\n")>
-    <InlineData("mnuBmYosanKanriOutput", "ZaiBmYosanKanriOutputEditControl", False, "KamokuName: 販売費及び一般管理費\n(?:(?!.*KamokuName).*\n)*?.*TogetsuHassei: 20,000\n(?:.*\n)*?.*KamokuName: \(内共通費配賦額\)\n(?:(?!.*KamokuName).*\n)*?.*TogetsuHassei: 20,000\n(?:.*\n)*?.*KamokuName: 営業損益\n(?:(?!.*KamokuName).*\n)*?.*TogetsuHassei: -20,000\n")>
+    <InlineData("mnuBmSonnekiOutput", "ZaiBmSonnekiOutputEditControl", True, "KamokuName: 販売費及び一般管理費\n(?:(?!.*KamokuName).*\n)*?.*RuikeiKingaku2: 20,000\n(?:.*\n)*?.*KamokuName: \(内共通費配賦額\)\n(?:(?!.*KamokuName).*\n)*?.*RuikeiKingaku2: 20,000\n(?:.*\n)*?.*KamokuName: 営業損益\n(?:(?!.*KamokuName).*\n)*?.*RuikeiKingaku2: △20,000\n")>
+    <InlineData("mnuBmYosanKanriOutput", "ZaiBmYosanKanriOutputEditControl", False, "KamokuName: 販売費及び一般管理費\n(?:(?!.*KamokuName).*\n)*?.*TogetsuHassei: 20,000\n(?:.*\n)*?.*KamokuName: \(内共通費配賦額\)\n(?:(?!.*KamokuName).*\n)*?.*TogetsuHassei: 20,000\n(?:.*\n)*?.*KamokuName: 営業損益\n(?:(?!.*KamokuName).*\n)*?.*TogetsuHassei: △20,000\n")>
     Public Sub AllocationIncludedCountsInTheReceivingDepartmentsTotals(menuID As String, report As String, byParents As Boolean, shown As String)
         Dim job As New BMenuJob(Function(f) False)
         Dim reports As String() = Nothing

@@ -26,6 +26,8 @@ Namespace Zai.Fw.Report
         Private m_ColumnLeft As Single
         ''' <summary>見出しの文字の数</summary>
         Private m_HeaderCount As Integer
+        ''' <summary>数値の列の項目とその基本書式（ReportStart で出力スタイルの符号の書式にする）</summary>
+        Private ReadOnly m_Formats As New Dictionary(Of TextBox, String)()
 
         Public Sub New()
             MyBase.New()
@@ -59,6 +61,13 @@ Namespace Zai.Fw.Report
             Me.Sections.Add(Me.PageFooter)
         End Sub
 
+        ''' <summary>数値の列の書式に出力スタイルの負数の符号（△ または -）を付ける</summary>
+        Private Sub ZaiFwListOutputEditBase_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+            For Each f As KeyValuePair(Of TextBox, String) In m_Formats
+                f.Key.OutputFormat = GetOutputFormat(f.Value)
+            Next
+        End Sub
+
         ''' <summary>帳票名を設定する</summary>
         Protected Sub SetTitle(ByVal title As String)
             Me.lblTitle.Text = title
@@ -71,7 +80,7 @@ Namespace Zai.Fw.Report
         ''' <param name="caption">列見出し</param>
         ''' <param name="dataField">帳票データの列名</param>
         ''' <param name="width">幅(inch)</param>
-        ''' <param name="outputFormat">書式（空は文字のまま、数値は右寄せ）</param>
+        ''' <param name="outputFormat">書式（空は文字のまま、数値は右寄せで負数は出力スタイルの符号）</param>
         Protected Function AddColumn(ByVal name As String, ByVal caption As String, ByVal dataField As String, ByVal width As Single, Optional ByVal outputFormat As String = "#,##0") As TextBox
             Dim align As String = If(String.IsNullOrEmpty(outputFormat), "text-align: left", "text-align: right")
             Dim lbl As New Label()
@@ -87,6 +96,7 @@ Namespace Zai.Fw.Report
             txt.Name = name
             txt.DataField = dataField
             txt.OutputFormat = outputFormat
+            If Not String.IsNullOrEmpty(outputFormat) Then m_Formats.Add(txt, outputFormat)
             txt.Left = m_ColumnLeft
             txt.Top = 0!
             txt.Width = width
