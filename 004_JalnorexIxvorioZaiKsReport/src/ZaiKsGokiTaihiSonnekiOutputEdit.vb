@@ -11,6 +11,9 @@ Imports Jalnorex.Ixvorio.Zai.Ks.Data
 Public Class ZaiKsGokiTaihiSonnekiOutputEdit
     Inherits ZaiFwListOutputEditBase
 
+    ''' <summary>ヘッダ（月の範囲では月ごとに1行）</summary>
+    Private m_Headers As DataTable
+
     Public Sub New()
         MyBase.New()
         Category = ZaiFwConst.Category.Gt
@@ -40,10 +43,7 @@ Public Class ZaiKsGokiTaihiSonnekiOutputEdit
         Dim months As Boolean = headers.Rows.Count > 1
         AddHeaderText("txtKomonsakiName", Convert.ToString(header("KomonsakiName")))
         AddHeaderText("txtKikan", If(months, "", KikanText(header) & "　") & "（単位：" & Convert.ToString(header("Tanni")) & "）")
-        ' 各期の列の見出しはヘッダのその期の年と見出し（月の範囲では見出しは月ごとの期間の行に）
-        For i As Integer = 1 To 5
-            SetColumnCaption("Kingaku" & i, WarekiText(header("Gengo" & i), header("Nen" & i), Nothing) & If(months, "", Convert.ToString(header("Midashi" & i))))
-        Next
+        m_Headers = headers
         ' 月の範囲では明細の各行にその月(Tsukisu)のヘッダの期間と見出し（1か月なら期間はページの見出しに）
         Dim meisai As DataTable = customInfo.GokiTaihiMeisaiDs.Tables(0).Copy()
         meisai.Columns.Add("TsukiKikan", GetType(String))
@@ -54,6 +54,14 @@ Public Class ZaiKsGokiTaihiSonnekiOutputEdit
             End If
         Next
         Me.DataSource = meisai
+    End Sub
+
+    ''' <summary>各期の列の見出しはそのページの月のヘッダのその期の年と見出し（月の範囲ではヘッダは月ごと）。</summary>
+    Private Sub PageHeader_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader.Format
+        Dim header As DataRow = If(m_Headers.Rows.Count > 1, m_Headers.Select("Tsukisu = " & Convert.ToString(Me.Fields("Tsukisu").Value))(0), m_Headers.Rows(0))
+        For i As Integer = 1 To 5
+            SetColumnCaption("Kingaku" & i, WarekiText(header("Gengo" & i), header("Nen" & i), Nothing) & Convert.ToString(header("Midashi" & i)))
+        Next
     End Sub
 
     ''' <summary>ヘッダの期間（損益計算書は事業年度の自～至）。</summary>

@@ -38,6 +38,9 @@ Public Class J09KsHikakuJobTests
             Assert.Equal(12, Regex.Matches(result.Text, "TextBox txtTsukiKikan: ").Count)
             Assert.Equal(12, Regex.Matches(result.Text, "TextBox KamokuName: " & If(reportClass.Contains("Taishaku"), "普通預金", "売上高") & "\r?$", RegexOptions.Multiline).Count)
             Assert.Matches("TextBox txtTsukiKikan: 令和8年\S+　4月期\r?\n", result.Text)
+            ' Each month's page heads its columns as the month's header has them: the periods before with 期末累計, the month's own with its month.
+            Assert.Equal(12, Regex.Matches(result.Text, " lblKingaku4: 令和\d+年期末累計\r?$", RegexOptions.Multiline).Count)
+            Assert.Matches(New Regex(" lblKingaku5: 令和8年5月期\r?$", RegexOptions.Multiline), result.Text)
         End If
     End Sub
 
