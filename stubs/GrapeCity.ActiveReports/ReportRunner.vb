@@ -5,6 +5,9 @@
 ' A sub-report in a detail of ColumnCount columns lays its sections down the first column, then on
 ' down the next (DownAcross), and below the last column a new row of columns on the next page; a group
 ' kept together (GroupKeepTogether) that reaches a column's foot goes on whole at the next column's top.
+' A section's NewColumn starts the next column of the report's detail (a new page after its last column, or where
+' it has one); a sub-report in such a detail begins in the column the report is in. Controls below a sub-report
+' that grew move down by what it grew.
 ' Text boxes bound by DataField take the current record's field. The pages it builds are lists of
 ' the controls' final texts and positions (inches).
 Imports System.Data
@@ -36,6 +39,7 @@ Namespace GrapeCity.ActiveReports
         Private m_BodyBottom As Single
         Private m_PageHasBody As Boolean
         Private m_PendingNewPage As Boolean
+        Private m_PendingNewColumn As Boolean
         ''' <summary>Where the body of the current page starts (below its page header and repeated group headers).</summary>
         Private m_BodyTop As Single
 
@@ -47,6 +51,10 @@ Namespace GrapeCity.ActiveReports
         Private m_ColumnPitch As Single
         Private m_NextColumnHeight As Single
         Private m_ColumnsBottom As Single
+        ' A band: the parent's column it begins in (its first row of columns starts there). The report: the column
+        ' a sub-report laid in its detail's columns ended in (-1: none).
+        Private m_FirstColumn As Integer
+        Private m_BandEndColumn As Integer = -1
         ' A group kept together (GroupKeepTogether) in columns: its first item on the band and where it began.
         Private m_KeepFrom As Integer = -1
         Private m_KeepTop As Single
@@ -106,6 +114,10 @@ Namespace GrapeCity.ActiveReports
                 m_PageHeight = ps.PaperWidth
             End If
             m_Margins = ps.Margins
+            If m_Detail IsNot Nothing AndAlso m_Detail.ColumnCount > 1 Then
+                m_ColumnCount = m_Detail.ColumnCount
+                m_ColumnPitch = (m_Report.PrintWidth + m_Detail.ColumnSpacing) / m_ColumnCount
+            End If
             m_Report.PageNumber = 0
             ' The first groups start on page 1, whose page header is laid out before they open.
             For k As Integer = 0 To m_GroupStartPage.Length - 1
@@ -117,9 +129,10 @@ Namespace GrapeCity.ActiveReports
         ''' <summary>
         ''' Runs a report inside a SubReport control of another report; returns its items (relative) and height.
         ''' roomFirst / roomNext: the room below the band's top on the parent's page and on its later pages; columns: the
-        ''' parent's detail when the control stands in it (its ColumnCount columns of the parent's print width).
+        ''' parent's detail when the control stands in it (its ColumnCount columns of the parent's print width); column: the
+        ''' parent's column the band begins in, and on return the one it ended in.
         ''' </summary>
-        Friend Shared Function RunBand(ByVal subReport As SectionReport, ByVal parent As SectionReport, ByRef height As Single, ByVal roomFirst As Single, ByVal roomNext As Single, ByVal columns As Detail) As List(Of PageItem)
+        Friend Shared Function RunBand(ByVal subReport As SectionReport, ByVal parent As SectionReport, ByRef height As Single, ByVal roomFirst As Single, ByVal roomNext As Single, ByVal columns As Detail, ByRef column As Integer) As List(Of PageItem)
             subReport.ParentReport = parent
             subReport.PageNumber = parent.PageNumber
             subReport.Document.Pages.Clear()
@@ -133,8 +146,11 @@ Namespace GrapeCity.ActiveReports
                 r.m_ColumnCount = columns.ColumnCount
                 r.m_ColumnPitch = (parent.PrintWidth + columns.ColumnSpacing) / columns.ColumnCount
                 r.m_NextColumnHeight = roomNext
+                r.m_Column = column
+                r.m_FirstColumn = column
             End If
             r.RunCore()
+            If r.m_ColumnCount > 1 Then column = r.m_Column
             height = If(r.m_ColumnCount > 1, Math.Max(r.m_ColumnsBottom, r.m_Y), r.m_Y)
             Return r.m_Page.Items
         End Function
@@ -390,6 +406,7 @@ Namespace GrapeCity.ActiveReports
 
         Private Sub EndPage()
             If m_Band Then Return
+            m_Column = 0
             If m_PageFooter IsNot Nothing Then
                 Dim h As Single
                 Dim items As List(Of PageItem) = FormatAndLayout(m_PageFooter, h)
@@ -416,6 +433,7 @@ Namespace GrapeCity.ActiveReports
             m_Column += 1
             If m_Column = m_ColumnCount Then
                 m_Column = 0
+                m_FirstColumn = 0
                 m_ColumnTop = m_BodyBottom
                 m_BodyBottom = m_ColumnTop + m_NextColumnHeight
             End If
@@ -423,9 +441,25 @@ Namespace GrapeCity.ActiveReports
             m_PageHasBody = False
         End Sub
 
+        ''' <summary>The report's next column, after its last a new page.</summary>
+        Private Sub NewColumn()
+            If m_Column + 1 >= m_ColumnCount Then
+                NewPage()
+                Return
+            End If
+            m_Column += 1
+            m_Y = m_BodyTop
+            m_PageHasBody = False
+        End Sub
+
+        ''' <summary>The left of the current column (a band's first row of columns begins at its parent's column).</summary>
+        Private Function ColumnLeft() As Single
+            Return (m_Column - m_FirstColumn) * m_ColumnPitch
+        End Function
+
         Private Sub AddItems(ByVal items As List(Of PageItem), ByVal top As Single)
             For Each it As PageItem In items
-                m_Page.Items.Add(it.Shifted(m_Margins.Left + m_Column * m_ColumnPitch, top))
+                m_Page.Items.Add(it.Shifted(m_Margins.Left + ColumnLeft(), top))
             Next
         End Sub
 
@@ -434,11 +468,11 @@ Namespace GrapeCity.ActiveReports
             Dim kept As List(Of PageItem) = m_Page.Items.GetRange(m_KeepFrom, m_Page.Items.Count - m_KeepFrom)
             m_Page.Items.RemoveRange(m_KeepFrom, kept.Count)
             Dim used As Single = m_Y - m_KeepTop
-            Dim fromLeft As Single = m_Column * m_ColumnPitch
+            Dim fromLeft As Single = ColumnLeft()
             m_Y = m_KeepTop
             NextColumn()
             For Each it As PageItem In kept
-                m_Page.Items.Add(it.Shifted(m_Column * m_ColumnPitch - fromLeft, m_ColumnTop - m_KeepTop))
+                m_Page.Items.Add(it.Shifted(ColumnLeft() - fromLeft, m_ColumnTop - m_KeepTop))
             Next
             m_KeepTop = m_ColumnTop
             m_Y = m_ColumnTop + used
@@ -463,10 +497,14 @@ Namespace GrapeCity.ActiveReports
             If Not m_Band Then
                 If m_PendingNewPage AndAlso m_PageHasBody Then NewPage()
                 m_PendingNewPage = False
+                If m_PendingNewColumn AndAlso m_PageHasBody Then NewColumn()
+                m_PendingNewColumn = False
             End If
+            m_BandEndColumn = -1
             ' The section formats first: its Format may set its NewPage, and the page it starts is headed after it.
             Dim items As List(Of PageItem) = FormatAndLayout(sec, height)
             If Not m_Band AndAlso (sec.NewPage = SectionReportModel.NewPage.Before OrElse sec.NewPage = SectionReportModel.NewPage.BeforeAfter) AndAlso m_PageHasBody Then NewPage()
+            If Not m_Band AndAlso (sec.NewColumn = SectionReportModel.NewColumn.Before OrElse sec.NewColumn = SectionReportModel.NewColumn.BeforeAfter) AndAlso m_PageHasBody Then NewColumn()
             If items Is Nothing Then Return
             placed = items
             If m_ColumnCount > 1 AndAlso m_Y + height > m_BodyBottom AndAlso m_KeepFrom >= 0 AndAlso m_KeepTop > m_ColumnTop Then MoveKeptToNextColumn()
@@ -484,7 +522,7 @@ Namespace GrapeCity.ActiveReports
                     Dim later As New List(Of PageItem)()
                     For Each it As PageItem In rest
                         If it.Y - offset + it.Height <= room OrElse it.Y - offset <= 0 Then
-                            m_Page.Items.Add(it.Shifted(m_Margins.Left + m_Column * m_ColumnPitch, m_Y - offset))
+                            m_Page.Items.Add(it.Shifted(m_Margins.Left + ColumnLeft(), m_Y - offset))
                         Else
                             later.Add(it)
                         End If
@@ -504,10 +542,14 @@ Namespace GrapeCity.ActiveReports
                 End While
             End If
             m_PageHasBody = True
+            If m_BandEndColumn >= 0 Then m_Column = m_BandEndColumn
             If TypeOf sec Is GroupHeader AndAlso DirectCast(sec, GroupHeader).UnderlayNext Then m_Y -= height
             sec.OnAfterPrint()
             If Not m_Band AndAlso (sec.NewPage = SectionReportModel.NewPage.After OrElse sec.NewPage = SectionReportModel.NewPage.BeforeAfter) Then
                 m_PendingNewPage = True
+            End If
+            If Not m_Band AndAlso (sec.NewColumn = SectionReportModel.NewColumn.After OrElse sec.NewColumn = SectionReportModel.NewColumn.BeforeAfter) Then
+                m_PendingNewColumn = True
             End If
         End Sub
 
@@ -525,6 +567,9 @@ Namespace GrapeCity.ActiveReports
             Dim items As New List(Of PageItem)()
             Dim bottom As Single = sec.Height
             Dim anchored As New List(Of PageItem)()
+            ' Each item's control top, and each sub-report that grew: its bottom as designed and what it grew.
+            Dim tops As New List(Of Single)()
+            Dim grown As New List(Of Single())()
             For Each c As ARControl In sec.Controls
                 If Not c.Visible Then Continue For
                 If TypeOf c Is Line Then
@@ -539,13 +584,17 @@ Namespace GrapeCity.ActiveReports
                     ' The room below the control on this page and on the next pages, which the band's columns fill.
                     Dim roomFirst As Single = If(m_Band, m_RoomFirst, m_BodyBottom) - m_Y - c.Top
                     Dim roomNext As Single = If(m_Band, m_RoomNext, m_BodyBottom - m_BodyTop) - c.Top
-                    Dim subItems As List(Of PageItem) = RunBand(sr.Report, m_Report, h, roomFirst, roomNext, TryCast(sec, Detail))
+                    Dim column As Integer = m_Column
+                    Dim subItems As List(Of PageItem) = RunBand(sr.Report, m_Report, h, roomFirst, roomNext, TryCast(sec, Detail), column)
+                    If m_ColumnCount > 1 AndAlso TypeOf sec Is Detail Then m_BandEndColumn = column
                     For Each it As PageItem In subItems
                         items.Add(it.Shifted(c.Left, c.Top))
+                        tops.Add(c.Top)
                     Next
                     If sr.CanGrow OrElse h <= c.Height Then
                         If sec.CanGrow Then bottom = Math.Max(bottom, c.Top + h)
                     End If
+                    If sr.CanGrow AndAlso h > c.Height Then grown.Add(New Single() {c.Top + c.Height, h - c.Height})
                 Else
                     Dim text As String = ControlText(c)
                     Dim h As Single = c.Height
@@ -558,6 +607,21 @@ Namespace GrapeCity.ActiveReports
                     End If
                     items.Add(New PageItem With {.Kind = c.GetType().Name, .Name = c.Name, .Text = text, .X = c.Left, .Y = c.Top, .Width = c.Width, .Height = h})
                     If sec.CanGrow Then bottom = Math.Max(bottom, c.Top + h)
+                End If
+                While tops.Count < items.Count
+                    tops.Add(items(tops.Count).Y)
+                End While
+            Next
+            ' Controls below a sub-report that grew move down by what it grew.
+            For i As Integer = 0 To items.Count - 1
+                Dim down As Single = 0
+                For Each g As Single() In grown
+                    If tops(i) >= g(0) Then down += g(1)
+                Next
+                If down > 0 Then
+                    items(i).Y += down
+                    items(i).Y2 += down
+                    If sec.CanGrow Then bottom = Math.Max(bottom, items(i).Y + items(i).Height)
                 End If
             Next
             Dim grow As Single = bottom - sec.Height

@@ -99,7 +99,10 @@ Public Class M2KsKessanshoJobTests
 
     ''' <summary>
     ''' Page 役員等 (frmZaiKsYakuin): its officer and auditor grids show the columns 役職名 and 氏名; 代表取締役 / 山田太郎 typed
-    ''' on the officers' first row and 監査役 / 佐藤花子 on the auditors', F9 (出力指示) prints both on page 4, and F12 keeps them.
+    ''' on the officers' first row, 取締役 / 鈴木一郎 and 取締役 / 田中次郎 on the next two, and 監査役 / 佐藤花子 on the
+    ''' auditors', F9 (出力指示) prints them on a page of their own (the section before ends its column with NewColumn.After,
+    ''' one column: a new page), the third officer above 以上の決算書を… (the officers' list grew and pushed it down), and F12
+    ''' keeps them.
     ''' </summary>
     <Fact>
     Public Sub OfficersTypedOnTheirPageArePrintedAndKept()
@@ -131,6 +134,10 @@ Public Class M2KsKessanshoJobTests
                                                headers = String.Join("|", {officers, auditors}.Select(Function(g) String.Join(",", BMenuJob.GridView(g).Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText))))
                                                PMsPage01JobTests.TypeInto(officers, 0, 0, "代表取締役")
                                                PMsPage01JobTests.TypeInto(officers, 0, 1, "山田太郎")
+                                               PMsPage01JobTests.TypeInto(officers, 1, 0, "取締役")
+                                               PMsPage01JobTests.TypeInto(officers, 1, 1, "鈴木一郎")
+                                               PMsPage01JobTests.TypeInto(officers, 2, 0, "取締役")
+                                               PMsPage01JobTests.TypeInto(officers, 2, 1, "田中次郎")
                                                PMsPage01JobTests.TypeInto(auditors, 0, 0, "監査役")
                                                PMsPage01JobTests.TypeInto(auditors, 0, 1, "佐藤花子")
                                                BMenuJob.Press(screen, 9)
@@ -152,6 +159,12 @@ Public Class M2KsKessanshoJobTests
         Dim text As String = File.ReadAllText(printed(0))
         Assert.Matches(New Regex(" Yakushoku2: 代\s+表\s+取\s+締\s+役\r?\n.* Name: 山田太郎\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" Yakushoku2: 監\s+査\s+役\r?\n.* Name: 佐藤花子\r?$", RegexOptions.Multiline), text)
+        Dim page As String = Regex.Split(text, "(?m)^=== Page ").Single(Function(p) p.Contains(" YakuinText1: "))
+        Assert.DoesNotContain(" KamokuName", page)
+        Dim third As Match = Regex.Match(page, "\[y=\s*([\d.]+) x=\s*[\d.]+ w=[\d.]+ h=([\d.]+)\] TextBox Name: 田中次郎")
+        Dim closing As Match = Regex.Match(page, "\[y=\s*([\d.]+) .*\] TextBox YakuinText2: ")
+        Assert.True(third.Success AndAlso closing.Success, page)
+        Assert.True(Val(third.Groups(1).Value) + Val(third.Groups(2).Value) <= Val(closing.Groups(1).Value), page)
         Assert.Equal("山田太郎|佐藤花子", kept)
     End Sub
 
