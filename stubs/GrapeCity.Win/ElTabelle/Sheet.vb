@@ -54,6 +54,16 @@ Namespace GrapeCity.Win.ElTabelle
                 If m.Msg <> &H100 OrElse Not IsCurrentCellInEditMode OrElse editing Is Nothing OrElse (key And Keys.KeyCode) < Keys.F1 OrElse (key And Keys.KeyCode) > Keys.F12 OrElse Not editing.EditingControlWantsInputKey(key, False) Then Return False
                 Return DirectCast(Parent, GridBase).PreviewKey(m)
             End Function
+            ''' <summary>F4 or Alt+Down on a list cell opens its list (before the form takes F4 or the view moves down)</summary>
+            Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
+                If GridCell.IsListKey(keyData) AndAlso DirectCast(Parent, GridBase).OpenList() Then Return True
+                Return MyBase.ProcessCmdKey(msg, keyData)
+            End Function
+            ''' <summary>Mono hands a key to the cell's editing box and then to the view: a key of an open list is the list's alone</summary>
+            Protected Overrides Function ProcessDataGridViewKey(e As KeyEventArgs) As Boolean
+                If TypeOf EditingControl Is ListEditBox AndAlso DirectCast(EditingControl, ListEditBox).ListKey(e.KeyData) Then Return True
+                Return MyBase.ProcessDataGridViewKey(e)
+            End Function
             Protected Overrides Sub OnHandleCreated(e As EventArgs)
                 Rebinding = True
                 Try
@@ -71,6 +81,74 @@ Namespace GrapeCity.Win.ElTabelle
                 End Try
             End Sub
         End Class
+
+        ''' <summary>A cell of the view: a list cell (ComboBoxEditor) shows its button and edits in a box that opens its list
+        ''' (the button's click, F4, Alt+Down); the list's item or the text typed is stored as a typed text is</summary>
+        Private Class GridCell
+            Inherits DataGridViewTextBoxCell
+            Private Function Combo(ByVal row As Integer) As Editors.ComboBoxEditor
+                Dim grid As GridBase = If(DataGridView Is Nothing, Nothing, TryCast(DataGridView.Parent, GridBase))
+                Return If(grid Is Nothing OrElse row < 0, Nothing, TryCast(grid.EditorAt(row, ColumnIndex), Editors.ComboBoxEditor))
+            End Function
+            Public Overrides ReadOnly Property EditType As Type
+                Get
+                    Return If(Combo(RowIndex) Is Nothing, MyBase.EditType, GetType(ListEditBox))
+                End Get
+            End Property
+            Public Overrides Sub InitializeEditingControl(rowIndex As Integer, initialFormattedValue As Object, style As DataGridViewCellStyle)
+                Dim box As ComboBox = TryCast(DataGridView.EditingControl, ListEditBox)
+                If box Is Nothing Then
+                    MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, style)
+                    Return
+                End If
+                box.DropDownStyle = ComboBoxStyle.DropDown
+                box.Font = style.Font
+                box.Items.Clear()
+                box.Items.AddRange(Combo(rowIndex).Items.Select(Function(i) CObj(i.ToString())).ToArray())
+                box.Text = If(initialFormattedValue, "").ToString()
+            End Sub
+            Friend Shared Function IsListKey(ByVal key As Keys) As Boolean
+                Return key = Keys.F4 OrElse key = (Keys.Alt Or Keys.Down)
+            End Function
+            ''' <summary>Whether a list cell shows its button (not where its editor hides it, or shows it only while edited)</summary>
+            Friend Shared Function ShowsButton(ByVal combo As Editors.ComboBoxEditor) As Boolean
+                Return combo IsNot Nothing AndAlso Not {Editors.Visibility.Never, Editors.Visibility.NotShown, Editors.Visibility.Hide, Editors.Visibility.Editing}.Contains(combo.ShowDropDown)
+            End Function
+            Friend Shared Function ButtonBounds(ByVal cell As Rectangle) As Rectangle
+                Return New Rectangle(cell.Right - 18, cell.Top + 1, 17, cell.Height - 3)
+            End Function
+            Protected Overrides Sub Paint(graphics As Graphics, clipBounds As Rectangle, cellBounds As Rectangle, rowIndex As Integer, cellState As DataGridViewElementStates, value As Object, formattedValue As Object, errorText As String, cellStyle As DataGridViewCellStyle, advancedBorderStyle As DataGridViewAdvancedBorderStyle, paintParts As DataGridViewPaintParts)
+                MyBase.Paint(graphics, clipBounds, cellBounds, rowIndex, cellState, value, formattedValue, errorText, cellStyle, advancedBorderStyle, paintParts)
+                If ShowsButton(Combo(rowIndex)) Then ControlPaint.DrawComboButton(graphics, ButtonBounds(cellBounds), ButtonState.Normal)
+            End Sub
+        End Class
+
+        ''' <summary>The box a list cell edits in: while its list is open, the arrows, Enter and Esc are the list's</summary>
+        Private Class ListEditBox
+            Inherits DataGridViewComboBoxEditingControl
+            Friend Function ListKey(ByVal keyData As Keys) As Boolean
+                Return DroppedDown AndAlso {Keys.Up, Keys.Down, Keys.Enter, Keys.Escape}.Contains(keyData)
+            End Function
+            Public Overrides Function EditingControlWantsInputKey(keyData As Keys, dataGridViewWantsInputKey As Boolean) As Boolean
+                Return ListKey(keyData) OrElse MyBase.EditingControlWantsInputKey(keyData, dataGridViewWantsInputKey)
+            End Function
+        End Class
+
+        ''' <summary>A click on a list cell's button opens its list</summary>
+        Private Sub View_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles View.CellMouseClick
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse e.Button <> MouseButtons.Left Then Return
+            Dim cell As Rectangle = View.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False)
+            If GridCell.ShowsButton(TryCast(EditorAt(e.RowIndex, e.ColumnIndex), Editors.ComboBoxEditor)) AndAlso GridCell.ButtonBounds(New Rectangle(0, 0, cell.Width, cell.Height)).Contains(e.Location) Then OpenList()
+        End Sub
+
+        ''' <summary>Opens the list of the current cell when it is a list cell that takes input (False when it isn't)</summary>
+        Private Function OpenList() As Boolean
+            If View.CurrentCell Is Nothing OrElse Not TypeOf EditorAt(View.CurrentCell.RowIndex, View.CurrentCell.ColumnIndex) Is Editors.ComboBoxEditor Then Return False
+            If Not View.IsCurrentCellInEditMode Then View.BeginEdit(False)
+            Dim box As ComboBox = TryCast(View.EditingControl, ComboBox)
+            If box IsNot Nothing Then box.DroppedDown = True
+            Return box IsNot Nothing
+        End Function
 
         ''' <summary>Passes a key of the view to the form's preview</summary>
         Friend Function PreviewKey(ByRef m As Message) As Boolean
@@ -335,7 +413,10 @@ Namespace GrapeCity.Win.ElTabelle
             ' rows without columns show nothing; and Mono's DataGridView (with AllowUserToAddRows off)
             ' throws ArgumentOutOfRangeException when RowCount is set while it has no column
             If cols = 0 Then rws = 0
-            If View.ColumnCount <> cols Then View.ColumnCount = cols
+            If View.ColumnCount > cols Then View.ColumnCount = cols
+            Do While View.ColumnCount < cols
+                View.Columns.Add(New DataGridViewColumn(New GridCell()))
+            Loop
             ' Mono's DataGridView moves a current cell out of the rows it removes to a row that may be gone too
             If View.RowCount > rws AndAlso View.CurrentCell IsNot Nothing AndAlso View.CurrentCell.RowIndex >= rws Then View.CurrentCell = Nothing
             If View.RowCount <> rws Then View.RowCount = rws

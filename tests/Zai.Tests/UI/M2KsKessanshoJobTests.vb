@@ -98,8 +98,9 @@ Public Class M2KsKessanshoJobTests
     End Sub
 
     ''' <summary>
-    ''' Page 役員等 (frmZaiKsYakuin): its officer and auditor grids show the columns 役職名 and 氏名; 代表取締役 / 山田太郎 typed
-    ''' on the officers' first row and 監査役 / 佐藤花子 on the auditors', F9 (出力指示) prints both on page 4, and F12 keeps them.
+    ''' Page 役員等 (frmZaiKsYakuin): its officer and auditor grids show the columns 役職名 and 氏名; on the officers' first row
+    ''' F4 opens the 役職名 list of the seeded titles (代表取締役, 取締役), Down and Enter pick 代表取締役, 山田太郎 typed beside it,
+    ''' 監査役 / 佐藤花子 typed on the auditors', F9 (出力指示) prints both on page 4, and F12 keeps them.
     ''' </summary>
     <Fact>
     Public Sub OfficersTypedOnTheirPageArePrintedAndKept()
@@ -108,6 +109,7 @@ Public Class M2KsKessanshoJobTests
         Dim before As String() = Directory.GetFiles(dir, "ZaiKsKessanshoOutputEdit-*")
         Dim headers As String = Nothing
         Dim kept As String = Nothing
+        Dim listed As String = Nothing
         Dim job As New BMenuJob(Function(f)
                                     If f.Name = "frmZaiKsInputShiji" Then
                                         DirectCast(f.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 3
@@ -129,7 +131,16 @@ Public Class M2KsKessanshoJobTests
                                                Dim officers = DirectCast(screen.Controls.Find("shtKessanshoYakuin", True).Single(), GrapeCity.Win.ElTabelle.GridBase)
                                                Dim auditors = DirectCast(screen.Controls.Find("shtKessanshoKansayaku", True).Single(), GrapeCity.Win.ElTabelle.GridBase)
                                                headers = String.Join("|", {officers, auditors}.Select(Function(g) String.Join(",", BMenuJob.GridView(g).Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).Select(Function(c) c.HeaderText))))
-                                               PMsPage01JobTests.TypeInto(officers, 0, 0, "代表取締役")
+                                               BMenuJob.Click(officers, 0, 0)
+                                               Dim view As DataGridView = BMenuJob.GridView(officers)
+                                               For Each key As Keys In {Keys.F4, Keys.Down, Keys.Enter}
+                                                   ' each key as the keyboard hands it to the grid
+                                                   Dim down As Message = Message.Create(view.Handle, &H100, New IntPtr(CInt(key)), IntPtr.Zero)
+                                                   If view.PreProcessControlMessage(down) <> PreProcessControlState.MessageProcessed Then GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view, {down})
+                                                   Application.DoEvents()
+                                                   Dim list As ComboBox = TryCast(view.EditingControl, ComboBox)
+                                                   If key = Keys.F4 AndAlso list IsNot Nothing AndAlso list.DroppedDown Then listed = String.Join(",", list.Items.Cast(Of Object)())
+                                               Next
                                                PMsPage01JobTests.TypeInto(officers, 0, 1, "山田太郎")
                                                PMsPage01JobTests.TypeInto(auditors, 0, 0, "監査役")
                                                PMsPage01JobTests.TypeInto(auditors, 0, 1, "佐藤花子")
@@ -147,6 +158,7 @@ Public Class M2KsKessanshoJobTests
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
         Assert.DoesNotContain(job.Messages, Function(m) m.Contains("エラー"))
         Assert.Equal("役職名,氏名|役職名,氏名", headers)
+        Assert.Equal("代表取締役,取締役", listed)
         Dim printed As String() = Directory.GetFiles(dir, "ZaiKsKessanshoOutputEdit-*").Except(before).ToArray()
         Assert.True(printed.Length = 1, "F9 printed " & printed.Length & " files")
         Dim text As String = File.ReadAllText(printed(0))
