@@ -1269,10 +1269,10 @@ INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUs
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_ShiwakeChushutsuFilePath', N'', N'抽出データの格納先を入力してください。', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_ShiwakeChushutsuInjusticeFilePath', N'', N'抽出データの格納先が正しくありません。', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_ShiwakeImportNoData', N'', N'取り込む仕訳データがありません。', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_ShiwakeImportTitleDate', N'', N'取込データの日付の項目がありません。', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_ShiwakeImportTitleDelFlag', N'', N'取込データの削除区分の項目がありません。', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_ShiwakeImportTitleKariKamokuCode', N'', N'取込データの借方科目コードの項目がありません。', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_ShiwakeImportTitleKashiKamokuCode', N'', N'取込データの貸方科目コードの項目がありません。', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_ShiwakeImportTitleDate', N'', N'取込データの年月日の項目がありません。', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_ShiwakeImportTitleDelFlag', N'', N'取込データの削除フラグの項目がありません。', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_ShiwakeImportTitleKariKamokuCode', N'', N'取込データの借方勘定科目コードの項目がありません。', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_ShiwakeImportTitleKashiKamokuCode', N'', N'取込データの貸方勘定科目コードの項目がありません。', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_ShiwakeImportTitleKingaku', N'', N'取込データの金額の項目がありません。', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_ShiwakeJishoCode', N'', N'仕訳辞書コードが正しくありません。', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_ShiwakeKakuteiTsuki', N'', N'確定月の仕訳は処理できません。', N'zai01', N'2026-04-01');

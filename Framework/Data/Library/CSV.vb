@@ -98,7 +98,8 @@ Namespace Framework.Library.CSV
                 For Each record As List(Of String) In records
                     If skipEmptyLine AndAlso record.Count = 1 AndAlso record(0) = String.Empty Then Continue For
                     While table.Columns.Count < record.Count
-                        table.Columns.Add("Column" & (table.Columns.Count + 1).ToString(), GetType(String)).DefaultValue = String.Empty
+                        ' the default set before the column is added, so the rows read before (a shorter title row) hold it too
+                        table.Columns.Add(New DataColumn("Column" & (table.Columns.Count + 1).ToString(), GetType(String)) With {.DefaultValue = String.Empty})
                     End While
                     Dim row As DataRow = table.NewRow()
                     For i As Integer = 0 To record.Count - 1

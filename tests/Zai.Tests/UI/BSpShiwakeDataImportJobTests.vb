@@ -5,7 +5,8 @@ Imports Jalnorex.Ixvorio.Framework.DataAccess
 ''' <summary>
 ''' The journal import job of 019 (mnuSpShiwakeDataImport and, on the conversion menu page, mnuPcShiwakeDataImport:
 ''' frmZaiSpShiwakeDataImport). The screen first asks for the file in frmZaiSpImportDataShitei; answered with a CSV
-''' file in the columns its code reads (削除フラグ, 年月日, 借方勘定科目コード, 貸方勘定科目コード, 金額, 摘要) and OK, and
+''' file in the columns its code reads (削除フラグ, 年月日, 借方勘定科目コード, 貸方勘定科目コード, 金額, 摘要; its line ends in a
+''' comma, one field more than its title row) and OK, and
 ''' the start question Yes, F10 writes the file's voucher: it is read back from M_ZaiShiwakeDenpyo. The voucher, and the
 ''' balances its import recalculated (none before), are removed at the end.
 ''' </summary>
@@ -19,7 +20,7 @@ Public Class BSpShiwakeDataImportJobTests
         Dim tekiyo As String = "B import " & menuID
         Dim csv As String = Path.Combine(Path.GetTempPath(), "bimport" & Guid.NewGuid().ToString("N") & ".csv")
         File.WriteAllText(csv, "削除フラグ,年月日,借方勘定科目コード,貸方勘定科目コード,金額,摘要" & vbCrLf &
-                               ",20260421,111,511,7777," & tekiyo & vbCrLf, Text.Encoding.GetEncoding("shift_jis"))
+                               ",20260421,111,511,7777," & tekiyo & "," & vbCrLf, Text.Encoding.GetEncoding("shift_jis"))
         Dim written As New List(Of Object())()
         Dim job As New BMenuJob(Function(f)
                                     If f.Name <> "frmZaiSpImportDataShitei" Then Return False
