@@ -1220,7 +1220,7 @@ INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUs
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_KamokuSiwakeJisyoUse', N'', N'仕訳辞書で使用されている科目のため削除できません。', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_KamokuSiwakeJisyoUseSeizo', N'', N'仕訳辞書で使用されている製造原価科目があるため、製造原価科目を使用しないにできません。', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_KamokuZandakaUse', N'', N'残高のある科目のため削除できません。', N'zai01', N'2026-04-01');
-INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_KamokuZandakaUseSeizo', N'', N'残高のある製造原価科目があるため、製造原価科目を使用しないにできません。', N'zai01', N'2026-04-01');
+INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_KamokuZandakaUseSeizo', N'', N'科目残高で使用されている製造原価科目があるため、製造原価科目を使用しないにできません。', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_KanseiDateHanniMae', N'', N'完成日が期間より前です。', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_KansetsuhiCode', N'', N'間接費コードが正しくありません。', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Err_KariKashiKamokuNashi', N'', N'借方・貸方の科目がありません。', N'zai01', N'2026-04-01');

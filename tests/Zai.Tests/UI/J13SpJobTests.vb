@@ -86,7 +86,7 @@ Public Class J13SpJobTests
     ''' </summary>
     <Theory>
     <InlineData("INSERT INTO M_ZaiKamokuZandaka (JimushoID, NaibuID, KamokuNaibuID, KiKbn, KishuZandaka) VALUES ('0001', 1, 25, '1', 0)",
-                "DELETE FROM M_ZaiKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 25", "残高のある製造原価科目があるため、製造原価科目を使用しないにできません。")>
+                "DELETE FROM M_ZaiKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 25", "科目残高で使用されている製造原価科目があるため、製造原価科目を使用しないにできません。")>
     <InlineData("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 99662, 0, '0', '2026-04-10', 25, 5000, 1, 5000, 5000)",
                 "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99662", "伝票で使用されている製造原価科目があるため、製造原価科目を使用しないにできません。")>
     Public Sub StartRefusedForTheManufacturingCostAccountInUseSaysWhy(use As String, undo As String, why As String)
