@@ -158,7 +158,13 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Dim key As ExitKeys = GetExitKey(keyData)
             If key <> ExitKeys.None Then
                 m_ExitKey = key
-                EditorSupport.MoveFocus(Me, key, Shortcuts, keyData)
+                m_Moving = True
+                Try
+                    EditorSupport.MoveFocus(Me, key, Shortcuts, keyData)
+                Finally
+                    m_Moving = False
+                    m_Refused = False
+                End Try
                 RaiseKeyExit()
                 Return True
             End If
@@ -168,12 +174,20 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         ''' <summary>The exit key moving the focus on: KeyExit comes as the box loses the focus (after its Validated, before the next box's GotFocus), else after the move; none when the box's checks refuse the entry and keep the focus</summary>
         Private m_ExitKey As ExitKeys
 
+        ''' <summary>True while an exit key moves the focus on; m_Refused once the box's checks refused the entry in that move: Mono sends the focus back to a refused box inside a user control, which validates it again, and that second time is refused without running the checks (and their message) again</summary>
+        Private m_Moving As Boolean
+        Private m_Refused As Boolean
+
         Protected Overrides Sub OnValidating(e As CancelEventArgs)
+            If m_Refused Then
+                e.Cancel = True
+                Return
+            End If
             ' held back while the checks run (a message they show takes the focus away)
             Dim key As ExitKeys = m_ExitKey
             m_ExitKey = ExitKeys.None
             MyBase.OnValidating(e)
-            If Not e.Cancel Then m_ExitKey = key
+            If Not e.Cancel Then m_ExitKey = key Else m_Refused = m_Moving
         End Sub
 
         Protected Overrides Sub OnLostFocus(e As EventArgs)
