@@ -517,6 +517,10 @@ Partial Public Class VZaiShiwakeDenpyoData
         
         Private columnTorihikisakiNaibuID As Global.System.Data.DataColumn
         
+        Private columnKariShohizeiSeikyuKbn As Global.System.Data.DataColumn
+        
+        Private columnKashiShohizeiSeikyuKbn As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -535,6 +539,11 @@ Partial Public Class VZaiShiwakeDenpyoData
             MyBase.Columns.Add(Me.columnFintechKey)
             Me.columnTorihikisakiNaibuID = New Global.System.Data.DataColumn("TorihikisakiNaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTorihikisakiNaibuID)
+            'V_ZaiShiwakeDenpyoInput の D.* が持つ列（型付きの AddV_ZaiShiwakeDenpyoRow の値の並びの後に置く）
+            Me.columnKariShohizeiSeikyuKbn = New Global.System.Data.DataColumn("KariShohizeiSeikyuKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKariShohizeiSeikyuKbn)
+            Me.columnKashiShohizeiSeikyuKbn = New Global.System.Data.DataColumn("KashiShohizeiSeikyuKbn", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKashiShohizeiSeikyuKbn)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

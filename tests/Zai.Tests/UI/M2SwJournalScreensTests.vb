@@ -314,17 +314,17 @@ Public Class M2SwJournalScreensTests
     ''' <summary>
     ''' mnuSwJidoTanaoroshiKeisan: with April's purchases of 300,000 and sales of 200,000, April chosen (the last month
     ''' processed) and a cost ratio of 70%, the calculation shows closing stock of 160,000 and 確認 writes the month-end
-    ''' voucher 商品 / 期末商品棚卸高.
+    ''' voucher 商品 / 期末商品棚卸高; run again for April with 60%, it shows 180,000 and 確認 books it in that voucher's place.
     ''' </summary>
     <Fact>
     Public Sub TheInventoryCalculationWritesItsVoucher()
-        Dim shown As String = Nothing
+        Dim shown As String = Nothing, again As String = Nothing, ratio As String = "70"
         Dim job As New BMenuJob(Function(f)
                                     If f.Name = "frmZaiSwJidoTanaoroshiTsukiShitei" Then
                                         TypeInto(Field(Of Control)(Field(Of Control)(f, "uclFromShoriTsuki"), "txtTsukiAppoint"), "4")
                                         TypeInto(Field(Of Control)(Field(Of Control)(f, "uclToShoriTsuki"), "txtTsukiAppoint"), "4")
                                     ElseIf f.Name = "frmZaiSwGenkaHiritsuShitei" Then
-                                        TypeInto(Field(Of Control)(f, "txtTokiGenkaHiritsu"), "70")
+                                        TypeInto(Field(Of Control)(f, "txtTokiGenkaHiritsu"), ratio)
                                     Else
                                         Return False
                                     End If
@@ -342,12 +342,20 @@ Public Class M2SwJournalScreensTests
                                    shown = Field(Of MultiRowSheet)(screen, "dgdShohinTanaoroshiKeisan")(1, "Key14").Text
                                    Field(Of Button)(screen, "btnBaseAffirmation").PerformClick()
                                    Application.DoEvents()
+                                   ratio = "60"
+                                   If Not screen.IsDisposed Then screen.Close()
+                                   Dim second As Form = job.Open("mnuSwJidoTanaoroshiKeisan")
+                                   again = Field(Of MultiRowSheet)(second, "dgdShohinTanaoroshiKeisan")(1, "Key14").Text
+                                   Field(Of Button)(second, "btnBaseAffirmation").PerformClick()
+                                   Application.DoEvents()
                                End Sub))
             Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
             Assert.Equal("160,000", shown)
-            Assert.Equal({New Date(2026, 4, 30), 21, 23}, Voucher("SELECT DenpyoDate, KariKamokuNaibuID, KashiKamokuNaibuID FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND Kingaku = 160000"))
+            Assert.Equal("180,000", again)
+            ' April's one month-end voucher (the count in the middle), replaced by 180,000.
+            Assert.Equal({New Date(2026, 4, 30), 1, 180000}, Voucher("SELECT DenpyoDate, COUNT(*), MAX(Kingaku) FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND KariKamokuNaibuID = 21 AND KashiKamokuNaibuID = 23 AND DeleteKbn = 0 GROUP BY DenpyoDate"))
         Finally
-            Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND (SerialNumber IN (99511, 99512) OR Kingaku = 160000)")
+            Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND (SerialNumber IN (99511, 99512) OR Kingaku IN (160000, 180000))")
         End Try
     End Sub
 
