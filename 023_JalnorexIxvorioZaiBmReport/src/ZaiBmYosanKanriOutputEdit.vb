@@ -11,6 +11,14 @@ Imports Jalnorex.Ixvorio.Zai.Bm.Data
 Public Class ZaiBmYosanKanriOutputEdit
     Inherits ZaiFwListOutputEditBase
 
+    ''' <summary>部門の見出し</summary>
+    Private txtBumonName As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private bumon As String
+    ''' <summary>製造原価の部の表題（ヘッダの ShoTitle）</summary>
+    Private shoTitle As String
+    ''' <summary>前の明細の予算管理区分（0 損益計算書、1 製造原価報告書）</summary>
+    Private yosanKanriKbn As Object
+
     Public Sub New()
         MyBase.New()
         Category = ZaiFwConst.Category.Gt
@@ -34,7 +42,9 @@ Public Class ZaiBmYosanKanriOutputEdit
     Private Sub ZaiBmYosanKanriOutputEdit_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim customInfo As ZaiBmYosanKanriOutputResultData = CType(Me.OutputInfo.Customize, ZaiBmYosanKanriOutputResultData)
         Dim header As DataRow = customInfo.YosanKanriHeaderDs(customInfo.HairetsuNumber).Tables(0).Rows(0)
-        AddHeaderText("txtBumonName", Convert.ToString(header("BumonCode")) & " " & Convert.ToString(header("BumonName")) & "　" & Convert.ToString(header("ShoTitle")))
+        bumon = Convert.ToString(header("BumonCode")) & " " & Convert.ToString(header("BumonName"))
+        shoTitle = Convert.ToString(header("ShoTitle"))
+        txtBumonName = AddHeaderText("txtBumonName", bumon)
         AddHeaderText("txtKikan", WarekiText(header("KessanDateGGG"), header("KessanDateYY"), header("KessanDateMM")) & "分　（" & WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD")) & "）　（単位：" & Convert.ToString(header("Tanni")) & "）")
         ' 円の表でもロジック(087)は予算の金額だけを 1000 で割る（予算は千円で出す）ので、予算の列の見出しに千円と書く
         If Convert.ToString(header("Tanni")) = "円" Then
@@ -43,6 +53,21 @@ Public Class ZaiBmYosanKanriOutputEdit
             SetColumnCaption("NenkanYosan", "年間予算(千円)")
         End If
         Me.DataSource = customInfo.YosanKanriMeisaiDs(customInfo.HairetsuNumber).Tables(0)
+    End Sub
+
+    ''' <summary>
+    ''' ロジック(087)は ShoTitle（製造原価報告書の表題）を製造原価の部（YosanKanriKbn 1）の表題とする：部門の見出しには
+    ''' そのページの部の表題を付ける（損益の部は損益計算書）
+    ''' </summary>
+    Private Sub PageHeader_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader.Format
+        txtBumonName.Text = bumon & "　" & If(Convert.ToString(Me.Fields("YosanKanriKbn").Value) = "1", shoTitle, "損益計算書")
+    End Sub
+
+    ''' <summary>部の変わる明細（製造原価の部の初め）は新しいページから</summary>
+    Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
+        Dim kbn As Object = Me.Fields("YosanKanriKbn").Value
+        Detail.NewPage = If(yosanKanriKbn IsNot Nothing AndAlso Not Object.Equals(kbn, yosanKanriKbn), GrapeCity.ActiveReports.SectionReportModel.NewPage.Before, GrapeCity.ActiveReports.SectionReportModel.NewPage.None)
+        yosanKanriKbn = kbn
     End Sub
 
 End Class

@@ -11,6 +11,14 @@ Imports Jalnorex.Ixvorio.Zai.Gt.Data
 Public Class ZaiGtNikiHikakuShisanhyoOutputEdit
     Inherits ZaiFwListOutputEditBase
 
+    ''' <summary>顧問先名の見出し</summary>
+    Private txtKomonsakiName As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private komonsakiName As String
+    ''' <summary>製造原価報告書の表題（ヘッダの ChohyoFukudai）</summary>
+    Private chohyoFukudai As String
+    ''' <summary>前の明細が製造原価の部（HyoKbn 5）か</summary>
+    Private seizoGenka As Object
+
     Public Sub New()
         MyBase.New()
         Category = ZaiFwConst.Category.ShisanHyo
@@ -28,10 +36,27 @@ Public Class ZaiGtNikiHikakuShisanhyoOutputEdit
     Private Sub ZaiGtNikiHikakuShisanhyoOutputEdit_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim customInfo As ZaiGtNikiHikakuShisanhyouOutputResultData = CType(Me.OutputInfo.Customize, ZaiGtNikiHikakuShisanhyouOutputResultData)
         Dim header As DataRow = customInfo.NikiHikakuShisanhyoOutputHeaderDs(customInfo.HairetsuNumber).Tables(0).Rows(0)
-        AddHeaderText("txtKomonsakiName", Convert.ToString(header("KomonsakiName")) & "　" & Convert.ToString(header("ChohyoFukudai")))
+        komonsakiName = Convert.ToString(header("KomonsakiName"))
+        chohyoFukudai = Convert.ToString(header("ChohyoFukudai"))
+        txtKomonsakiName = AddHeaderText("txtKomonsakiName", komonsakiName)
         AddHeaderText("txtKikan", WarekiText(header("ShutsuryokuGengo"), header("ShutsuryokuYear"), header("ShutsuryokuTsuki")) & "　" & Convert.ToString(header("RuikeiKikan")) & "　（単位：" & Convert.ToString(header("KingakuTanni")) & "）")
         SetColumnCaption("ZennenDogetsuZandaka", Convert.ToString(header("TitleDoKingaku")))
         Me.DataSource = customInfo.NikiHikakuShisanhyoOutputMeisaiDs(customInfo.HairetsuNumber).Tables(0)
+    End Sub
+
+    ''' <summary>
+    ''' ChohyoFukudai は製造原価の部（HyoKbn 5）の表題：Excel の出力(ZaiGtNikiHikakuShisanhyoOutputEditControl_exl)が
+    ''' 製造原価報告書のシートにだけ書くとおり、そのページの見出しにだけ付ける
+    ''' </summary>
+    Private Sub PageHeader_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader.Format
+        txtKomonsakiName.Text = komonsakiName & If(Convert.ToString(Me.Fields("HyoKbn").Value) = "5", "　" & chohyoFukudai, "")
+    End Sub
+
+    ''' <summary>製造原価の部は新しいページから</summary>
+    Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
+        Dim seizo As Object = (Convert.ToString(Me.Fields("HyoKbn").Value) = "5")
+        Detail.NewPage = If(seizoGenka IsNot Nothing AndAlso Not Object.Equals(seizo, seizoGenka), GrapeCity.ActiveReports.SectionReportModel.NewPage.Before, GrapeCity.ActiveReports.SectionReportModel.NewPage.None)
+        seizoGenka = seizo
     End Sub
 
 End Class

@@ -26,6 +26,8 @@ Public Class ZaiKaYosanKanriOutputEdit
     ''' </summary>
     Private customInfo As ZaiKaYosanKanriOutputResultData
     Private headerRow As CZaiYosanKanriOutputHeaderData.C_ZaiYosanKanriOutputHeaderRow
+    ''' <summary>前の明細の予算管理区分（0 損益計算書、1 製造原価報告書）</summary>
+    Private yosanKanriKbn As Object
 
     ''' <summary>金額の項目（DataField と同じ名前）</summary>
     Private ReadOnly kingakuFields As String() = {"ZengetsuRuikei", "TogetsuHassei", "TogetsuRuikei", "HeikinHasseiGaku", "HitoriHeikinTogetsu", "HitoriHeikinRuikei", "TogetsuYosan", "RuikeiYosan", "NenkanYosan"}
@@ -58,8 +60,8 @@ Public Class ZaiKaYosanKanriOutputEdit
         ' HairetsuNumber picks the month's header and detail pair; only the first header row is read.
         headerRow = customInfo.YosanKanriOutputHeaderDs(customInfo.HairetsuNumber).C_ZaiYosanKanriOutputHeader(0)
 
-        'データソースをコネクトする（行番号順）
-        DataSource = customInfo.YosanKanriOutputMeisaiData(customInfo.HairetsuNumber).C_ZaiYosanKanriOutputMeisai.Select("", "Renban")
+        'データソースをコネクトする（損益計算書、製造原価報告書の部ごとに行番号順）
+        DataSource = customInfo.YosanKanriOutputMeisaiData(customInfo.HairetsuNumber).C_ZaiYosanKanriOutputMeisai.Select("", "YosanKanriKbn, Renban")
 
         '書式（マイナス記号は出力様式に従う）
         For Each name As String In kingakuFields
@@ -107,8 +109,8 @@ Public Class ZaiKaYosanKanriOutputEdit
         KomonsakiID.Value = MyClass.UserContext.Komonsaki.KomonsakiID
         KomonsakiName.Value = MyClass.UserContext.Komonsaki.Name
 
-        '帳票名
-        Title.Value = headerRow("ShoTitle")
+        '帳票名（ロジック(047)の ShoTitle は製造原価報告書の表題：そのページの部の表題、損益の部は損益計算書）
+        Title.Value = If(NullReplace.NInt(Me.Fields("YosanKanriKbn").Value) = 1, headerRow("ShoTitle"), "損益計算書")
 
         '事業年度・決算年月・単位
         FromJigyoNendoGGG.Value = headerRow("FromJigyoNendoGGG")
@@ -142,6 +144,11 @@ Public Class ZaiKaYosanKanriOutputEdit
     Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
 
         MyBase.DetailFormat(sender, e)
+
+        '部の変わる明細（製造原価の部の初め）は新しいページから
+        Dim kbn As Object = Me.Fields("YosanKanriKbn").Value
+        Detail.NewPage = If(yosanKanriKbn IsNot Nothing AndAlso Not Object.Equals(kbn, yosanKanriKbn), SectionReportModel.NewPage.Before, SectionReportModel.NewPage.None)
+        yosanKanriKbn = kbn
 
         '科目名は括弧で囲む
         KamokuName.Value = NullReplace.NStr(Me.Fields("Kakko1").Value) & NullReplace.NStr(Me.Fields("KamokuName").Value) & NullReplace.NStr(Me.Fields("Kakko2").Value)

@@ -9,7 +9,9 @@
 ''' April of the current year printed (PDF) shows the test's department (on the department outputs) and its April
 ''' voucher (支払手数料 to 現金; 07-31 in thousand yen, its style's unit). The income statement's range is chosen as the
 ''' departments under their parents (its first choice, the summary targets, holds none). 支払手数料 prints on its seeded
-''' line of the income statement (report 1, section 3). The test writes the department and its voucher, removed at the end.
+''' line of the income statement (report 1, section 3); a second voucher (材料仕入高 8,080 to 現金) on the cost report's line (section
+''' 5): the budget tables print each part on its own page under its title, 損益計算書 and the style's 製造原価報告書. The test writes
+''' the department and its vouchers, removed at the end.
 ''' </summary>
 <Collection("Database")>
 Public Class BBmRengetsuYosanKanriJobTests
@@ -20,9 +22,9 @@ Public Class BBmRengetsuYosanKanriJobTests
     <Theory>
     <InlineData("mnuBmSonnekiOutput", "ZaiBmSonnekiOutputEditControl", "B60部門", "6,060", True, "txtKikan: 令和8年4月分　（令和8年4月1日～令和9年3月31日）")>
     <InlineData("mnuBmRengetsuOutput", "ZaiBmRengetsuOutputEditControl", "B60部門", "6,060", False, "txtKikan: 令和8年4月分　（令和8年4月1日～令和9年3月31日）　（単位：円）")>
-    <InlineData("mnuBmYosanKanriOutput", "ZaiBmYosanKanriOutputEditControl", "B60部門", "6,060", False, "txtKikan: 令和8年4月分　（令和8年4月1日～令和9年3月31日）　（単位：円）|Label lblTogetsuYosan: 当月予算(千円)")>
-    <InlineData("mnuKaYosanKanriOutput", "ZaiKaYosanKanriOutputEditControl", "支払手数料", "TogetsuHassei: 6", False)>
-    Public Sub PrintsTheDepartmentsVoucherOfTheMonth(menuID As String, report As String, shown As String, amount As String, byParents As Boolean, Optional header As String = Nothing)
+    <InlineData("mnuBmYosanKanriOutput", "ZaiBmYosanKanriOutputEditControl", "B60部門", "6,060", False, "txtKikan: 令和8年4月分　（令和8年4月1日～令和9年3月31日）　（単位：円）|Label lblTogetsuYosan: 当月予算(千円)", "txtBumonName: B60 B60部門　")>
+    <InlineData("mnuKaYosanKanriOutput", "ZaiKaYosanKanriOutputEditControl", "支払手数料", "TogetsuHassei: 6", False, Nothing, "TextBox Title: ")>
+    Public Sub PrintsTheDepartmentsVoucherOfTheMonth(menuID As String, report As String, shown As String, amount As String, byParents As Boolean, Optional header As String = Nothing, Optional title As String = Nothing)
         Dim job As New BMenuJob(Function(f) False)
         Dim reports As String() = Nothing
         ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}},
@@ -31,6 +33,8 @@ Public Class BBmRengetsuYosanKanriJobTests
                     Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, @p0, 'B60', N'B60部門', '', '0', '0', '0', '0', 1)", BumonNaibuID)
                     Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 7, @p2, 6060, 1, 6060, 6060)",
                             SerialNumber, New Date(2026, 4, 20), BumonNaibuID)
+                    Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 25, @p2, 8080, 1, 8080, 8080)",
+                            SerialNumber + 1, New Date(2026, 4, 21), BumonNaibuID)
                     reports = Printed.Reports(report, Sub() job.Run(menuID, Sub(screen)
                                                                                DirectCast(screen.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
                                                                                DirectCast(screen.Controls.Find("uclToOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
@@ -40,7 +44,7 @@ Public Class BBmRengetsuYosanKanriJobTests
                                                                                BMenuJob.Press(screen, 9)
                                                                            End Sub))
                 Finally
-                    Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber)
+                    Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (@p0, @p1)", SerialNumber, SerialNumber + 1)
                     Db.Exec("DELETE FROM M_ZaiBumonKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID)
                     Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID)
                 End Try
@@ -55,6 +59,12 @@ Public Class BBmRengetsuYosanKanriJobTests
             For Each part As String In header.Split("|"c)
                 Assert.Contains(part, text)
             Next
+        End If
+        ' The budget tables: the income statement's page under 損益計算書, the cost report's under its title.
+        If title IsNot Nothing Then
+            Dim pages As String() = text.Split({"=== Page "}, StringSplitOptions.None)
+            Assert.Contains(title & "損益計算書", pages.Single(Function(page) page.Contains("KamokuName: 支払手数料")))
+            Assert.Contains(title & "製造原価報告書", pages.Single(Function(page) page.Contains("KamokuName: 材料仕入高")))
         End If
     End Sub
 

@@ -175,15 +175,38 @@ Public Class J02GtOutputJobTests
         Assert.Matches(New Regex(" TextBox Page: 1\r?$", RegexOptions.Multiline), result.Text)
     End Sub
 
-    ''' <summary>02-55: the April voucher's sides on 売上高 and on the assets total 資産 (lines whose sides follow the output style).</summary>
+    ''' <summary>02-55: the April voucher's sides on 売上高 and on the assets total 資産 (lines whose sides follow the output style);
+    ''' with an April materials purchase (材料仕入高 8,080 from 買掛金) the cost report follows on a page of its own, the one page
+    ''' whose header bears the cost report's title (the style's 製造原価報告書). The seed's 当期製造原価 adds into no total of the
+    ''' income statement, so the output finds the books out of balance: its balance-error dialog is answered OK, to print.</summary>
     <Fact>
     Public Sub TwoPeriodTrialBalancePrintsAprilsDebitsAndCredits()
-        Dim result = Print("mnuGtNikiHikakuShisanhyoOutput", "ZaiGtNikiHikakuShisanhyoOutputEditControl", "uclFromOutputMonth uclToOutputMonth")
+        Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
+                          "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
+                          "VALUES ('0001', 1, @p0, 0, '0', 904, @p1, 25, 0, 8080, 8080, 0, 0, '0', '0', 0, '2', 4, 0, 8080, 8080, 0, 0, '0', '0', 0, '2', 8080, N'J02材料', 0, 1)",
+                     SerialNumber + 3, New Date(2026, 4, 15))
+                result = Print("mnuGtNikiHikakuShisanhyoOutput", "ZaiGtNikiHikakuShisanhyoOutputEditControl", "uclFromOutputMonth uclToOutputMonth",
+                               answer:=Function(f)
+                                           If f.Name <> "frmZaiFw2BalanceError" Then Return False
+                                           DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
+                                           Return True
+                                       End Function)
+            Finally
+                Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber + 3)
+            End Try
+        End Using
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
         Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
         Assert.Matches(New Regex("TextBox KamokuName: 売上高\r?\n.*TextBox ZengetsuZandaka: 0\r?\n.*TextBox Karikata: 0\r?\n.*TextBox Kashikata: 110,000\r?\n"), result.Text)
         Assert.Contains("前 期 同 月 残 高", result.Text)
         Assert.Matches(New Regex("TextBox KamokuName: 資産\r?\n.*TextBox ZengetsuZandaka: 0\r?\n.*TextBox Karikata: 121,000\r?\n.*TextBox Kashikata: 0\r?\n"), result.Text)
+        Dim pages As String() = Regex.Split(result.Text, "=== Page ")
+        Assert.Matches("txtKomonsakiName: サンプル商事株式会社\r?\n", pages.Single(Function(page) page.Contains("KamokuName: 売上高")))
+        Assert.Contains("txtKomonsakiName: サンプル商事株式会社　製造原価報告書", pages.Single(Function(page) page.Contains("KamokuName: 材料仕入高")))
     End Sub
 
     <Theory>
