@@ -17,7 +17,7 @@ Public Class M5GtNikiHikakuShisanhyoReportTests
         Dim h = header.C_ZaiNikiHikakuShisanOutputHeader.NewC_ZaiNikiHikakuShisanOutputHeaderRow()
         h.KomonsakiID = "1001"
         h.KomonsakiName = "二期商事"
-        h.ChohyoFukudai = "（貸借対照表）"
+        h.ChohyoFukudai = "製造原価報告書"
         h.ShutsuryokuGengo = "令和"
         h.ShutsuryokuYear = 8
         h.ShutsuryokuTsuki = 5
@@ -43,7 +43,8 @@ Public Class M5GtNikiHikakuShisanhyoReportTests
 
         Dim text As String = ReportPdfText.Print(context, "ZaiGtNikiHikakuShisanhyoOutputEditControl", data)
         Assert.Matches(New Regex("^=== Page 1 / 1 ", RegexOptions.Multiline), text)
-        Assert.Matches(New Regex(" txtKomonsakiName: 二期商事　（貸借対照表）\r?$", RegexOptions.Multiline), text)
+        ' The cost report's title (ChohyoFukudai) heads the pages of its part (HyoKbn 5) alone, not this row's.
+        Assert.Matches(New Regex(" txtKomonsakiName: 二期商事\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" txtKikan: 令和8年5月　4月～5月　（単位：円）\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" KamokuName: 現金\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" ZengetsuZandaka: 500,000\r?$", RegexOptions.Multiline), text)
