@@ -11,6 +11,13 @@ Imports Jalnorex.Ixvorio.Zai.Bm.Data
 Public Class ZaiBmRengetsuOutputEdit
     Inherits ZaiFwListOutputEditBase
 
+    ''' <summary>部門の見出し</summary>
+    Private txtBumonName As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    ''' <summary>部ごとのヘッダ（TitleKbn 1 損益計算書、2 製造原価報告書）</summary>
+    Private headers As DataTable
+    ''' <summary>前の明細の TitleKbn</summary>
+    Private titleKbn As Object
+
     Public Sub New()
         MyBase.New()
         Category = ZaiFwConst.Category.Gt
@@ -39,14 +46,29 @@ Public Class ZaiBmRengetsuOutputEdit
 
     Private Sub ZaiBmRengetsuOutputEdit_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim customInfo As ZaiBmRengetsuOutputResultData = CType(Me.OutputInfo.Customize, ZaiBmRengetsuOutputResultData)
-        Dim header As DataRow = customInfo.RengetsuOutputHeaderDs(customInfo.HairetsuNumber).Tables(0).Rows(0)
-        AddHeaderText("txtBumonName", Convert.ToString(header("BumonCode")) & " " & Convert.ToString(header("BumonName")) & "　" & Convert.ToString(header("ShoTitle")))
+        headers = customInfo.RengetsuOutputHeaderDs(customInfo.HairetsuNumber).Tables(0)
+        Dim header As DataRow = headers.Rows(0)
+        txtBumonName = AddHeaderText("txtBumonName", Convert.ToString(header("BumonCode")) & " " & Convert.ToString(header("BumonName")) & "　" & Convert.ToString(header("ShoTitle")))
         AddHeaderText("txtKikan", WarekiText(header("TeishutsuGengo"), header("TeishutsuNen"), header("TeishutsuTsuki")) & "分　（" & WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD")) & "）　（単位：円）")
         ' 月の列の見出しはヘッダの各月
         For i As Integer = 1 To 12
             SetColumnCaption("Kingaku" & i, Convert.ToString(header("Tsuki" & i)) & "月")
         Next
         Me.DataSource = customInfo.RengetsuOutputMeisaiDs(customInfo.HairetsuNumber).Tables(0)
+    End Sub
+
+    ''' <summary>ロジック(087)は部ごとにヘッダを作る（TitleKbn）：部門の見出しにはそのページの部のヘッダの表題を付ける</summary>
+    Private Sub PageHeader_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader.Format
+        For Each header As DataRow In headers.Select("TitleKbn = " & Val(Convert.ToString(Me.Fields("TitleKbn").Value)))
+            txtBumonName.Text = Convert.ToString(header("BumonCode")) & " " & Convert.ToString(header("BumonName")) & "　" & Convert.ToString(header("ShoTitle"))
+        Next
+    End Sub
+
+    ''' <summary>部の変わる明細（製造原価の部の初め）は新しいページから</summary>
+    Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
+        Dim kbn As Object = Me.Fields("TitleKbn").Value
+        Detail.NewPage = If(titleKbn IsNot Nothing AndAlso Not Object.Equals(kbn, titleKbn), GrapeCity.ActiveReports.SectionReportModel.NewPage.Before, GrapeCity.ActiveReports.SectionReportModel.NewPage.None)
+        titleKbn = kbn
     End Sub
 
 End Class

@@ -22,7 +22,7 @@ Public Class BBmRengetsuYosanKanriJobTests
 
     <Theory>
     <InlineData("mnuBmSonnekiOutput", "ZaiBmSonnekiOutputEditControl", "B60部門", "6,060", True, "txtKikan: 令和8年4月分　（令和8年4月1日～令和9年3月31日）")>
-    <InlineData("mnuBmRengetsuOutput", "ZaiBmRengetsuOutputEditControl", "B60部門", "6,060", False, "txtKikan: 令和8年4月分　（令和8年4月1日～令和9年3月31日）　（単位：円）")>
+    <InlineData("mnuBmRengetsuOutput", "ZaiBmRengetsuOutputEditControl", "B60部門", "6,060", False, "txtKikan: 令和8年4月分　（令和8年4月1日～令和9年3月31日）　（単位：円）", "txtBumonName: B60 B60部門　")>
     <InlineData("mnuBmYosanKanriOutput", "ZaiBmYosanKanriOutputEditControl", "B60部門", "6,060", False, "txtKikan: 令和8年4月分　（令和8年4月1日～令和9年3月31日）　（単位：円）|Label lblTogetsuYosan: 当月予算(千円)", "txtBumonName: B60 B60部門　")>
     <InlineData("mnuKaYosanKanriOutput", "ZaiKaYosanKanriOutputEditControl", "支払手数料", "TogetsuHassei: 6", False, Nothing, "TextBox Title: ")>
     Public Sub PrintsTheDepartmentsVoucherOfTheMonth(menuID As String, report As String, shown As String, amount As String, byParents As Boolean, Optional header As String = Nothing, Optional title As String = Nothing)
