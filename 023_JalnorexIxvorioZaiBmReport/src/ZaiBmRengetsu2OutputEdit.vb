@@ -1,74 +1,17 @@
 Imports Jalnorex.Ixvorio.Framework.Library.Attribute
-Imports Jalnorex.Ixvorio.Zai.Fw.Report
-Imports Jalnorex.Ixvorio.Zai.Fw.Data
-Imports Jalnorex.Ixvorio.Zai.Bm.Data
 
 ''' <summary>
 ''' 部門別連続損益計算書（千円単位）の1部門分の帳票。ZaiBmRengetsuOutputEditControl が Tanni 0 以外のときに
-''' HairetsuNumber 番目のヘッダと明細を渡す。
+''' HairetsuNumber 番目のヘッダと明細を渡す。円単位の帳票と同じ並びで、単位の見出しだけが違う。
 ''' </summary>
 <ClassVersion("1.0.0")>
 Public Class ZaiBmRengetsu2OutputEdit
-    Inherits ZaiFwListOutputEditBase
+    Inherits ZaiBmRengetsuOutputEdit
 
-    ''' <summary>部門の見出し</summary>
-    Private txtBumonName As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    ''' <summary>部ごとのヘッダ（TitleKbn 1 損益計算書、2 製造原価報告書）</summary>
-    Private headers As DataTable
-    ''' <summary>前の明細の TitleKbn</summary>
-    Private titleKbn As Object
-
-    Public Sub New()
-        MyBase.New()
-        Category = ZaiFwConst.Category.Gt
-        Me.PageSettings.Orientation = GrapeCity.ActiveReports.Document.Section.PageOrientation.Landscape
-        Me.PageSettings.PaperWidth = 11.69306!
-        Me.PageSettings.PaperHeight = 8.268056!
-        Me.PrintWidth = 10.8!
-        Me.lblTitle.Width = 10.8!
-        SetTitle("部門別連続損益計算書")
-        AddColumn("KamokuName", "科目", "KamokuName", 1.6!, "")
-        AddColumn("Kingaku1", "1", "Kingaku1", 0.62!, "#,##0")
-        AddColumn("Kingaku2", "2", "Kingaku2", 0.62!, "#,##0")
-        AddColumn("Kingaku3", "3", "Kingaku3", 0.62!, "#,##0")
-        AddColumn("Kingaku4", "4", "Kingaku4", 0.62!, "#,##0")
-        AddColumn("Kingaku5", "5", "Kingaku5", 0.62!, "#,##0")
-        AddColumn("Kingaku6", "6", "Kingaku6", 0.62!, "#,##0")
-        AddColumn("Kingaku7", "7", "Kingaku7", 0.62!, "#,##0")
-        AddColumn("Kingaku8", "8", "Kingaku8", 0.62!, "#,##0")
-        AddColumn("Kingaku9", "9", "Kingaku9", 0.62!, "#,##0")
-        AddColumn("Kingaku10", "10", "Kingaku10", 0.62!, "#,##0")
-        AddColumn("Kingaku11", "11", "Kingaku11", 0.62!, "#,##0")
-        AddColumn("Kingaku12", "12", "Kingaku12", 0.62!, "#,##0")
-        AddColumn("RuikeiKingaku", "累計", "RuikeiKingaku", 0.9!, "#,##0")
-        AddColumn("Koseihi", "構成比(%)", "Koseihi", 0.6!, "#,##0.0")
-    End Sub
-
-    Private Sub ZaiBmRengetsu2OutputEdit_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
-        Dim customInfo As ZaiBmRengetsuOutputResultData = CType(Me.OutputInfo.Customize, ZaiBmRengetsuOutputResultData)
-        headers = customInfo.RengetsuOutputHeaderDs(customInfo.HairetsuNumber).Tables(0)
-        Dim header As DataRow = headers.Rows(0)
-        txtBumonName = AddHeaderText("txtBumonName", Convert.ToString(header("BumonCode")) & " " & Convert.ToString(header("BumonName")) & "　" & Convert.ToString(header("ShoTitle")))
-        AddHeaderText("txtKikan", WarekiText(header("TeishutsuGengo"), header("TeishutsuNen"), header("TeishutsuTsuki")) & "分　（" & WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD")) & "）　（単位：千円）")
-        ' 月の列の見出しはヘッダの各月
-        For i As Integer = 1 To 12
-            SetColumnCaption("Kingaku" & i, Convert.ToString(header("Tsuki" & i)) & "月")
-        Next
-        Me.DataSource = customInfo.RengetsuOutputMeisaiDs(customInfo.HairetsuNumber).Tables(0)
-    End Sub
-
-    ''' <summary>ロジック(087)は部ごとにヘッダを作る（TitleKbn）：部門の見出しにはそのページの部のヘッダの表題を付ける</summary>
-    Private Sub PageHeader_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader.Format
-        For Each header As DataRow In headers.Select("TitleKbn = " & Val(Convert.ToString(Me.Fields("TitleKbn").Value)))
-            txtBumonName.Text = Convert.ToString(header("BumonCode")) & " " & Convert.ToString(header("BumonName")) & "　" & Convert.ToString(header("ShoTitle"))
-        Next
-    End Sub
-
-    ''' <summary>部の変わる明細（製造原価の部の初め）は新しいページから</summary>
-    Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
-        Dim kbn As Object = Me.Fields("TitleKbn").Value
-        Detail.NewPage = If(titleKbn IsNot Nothing AndAlso Not Object.Equals(kbn, titleKbn), GrapeCity.ActiveReports.SectionReportModel.NewPage.Before, GrapeCity.ActiveReports.SectionReportModel.NewPage.None)
-        titleKbn = kbn
-    End Sub
+    Protected Overrides ReadOnly Property TanniText As String
+        Get
+            Return "千円"
+        End Get
+    End Property
 
 End Class

@@ -44,12 +44,19 @@ Public Class ZaiBmRengetsuOutputEdit
         AddColumn("Koseihi", "構成比(%)", "Koseihi", 0.6!, "#,##0.0")
     End Sub
 
+    ''' <summary>金額の単位（ZaiBmRengetsu2OutputEdit は千円）</summary>
+    Protected Overridable ReadOnly Property TanniText As String
+        Get
+            Return "円"
+        End Get
+    End Property
+
     Private Sub ZaiBmRengetsuOutputEdit_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim customInfo As ZaiBmRengetsuOutputResultData = CType(Me.OutputInfo.Customize, ZaiBmRengetsuOutputResultData)
         headers = customInfo.RengetsuOutputHeaderDs(customInfo.HairetsuNumber).Tables(0)
         Dim header As DataRow = headers.Rows(0)
         txtBumonName = AddHeaderText("txtBumonName", Convert.ToString(header("BumonCode")) & " " & Convert.ToString(header("BumonName")) & "　" & Convert.ToString(header("ShoTitle")))
-        AddHeaderText("txtKikan", WarekiText(header("TeishutsuGengo"), header("TeishutsuNen"), header("TeishutsuTsuki")) & "分　（" & WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD")) & "）　（単位：円）")
+        AddHeaderText("txtKikan", WarekiText(header("TeishutsuGengo"), header("TeishutsuNen"), header("TeishutsuTsuki")) & "分　（" & WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD")) & "）　（単位：" & TanniText & "）")
         ' 月の列の見出しはヘッダの各月
         For i As Integer = 1 To 12
             SetColumnCaption("Kingaku" & i, Convert.ToString(header("Tsuki" & i)) & "月")
