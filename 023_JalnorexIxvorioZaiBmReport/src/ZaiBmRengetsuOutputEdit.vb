@@ -15,8 +15,6 @@ Public Class ZaiBmRengetsuOutputEdit
     Private txtBumonName As GrapeCity.ActiveReports.SectionReportModel.TextBox
     ''' <summary>部ごとのヘッダ（TitleKbn 1 損益計算書、2 製造原価報告書）</summary>
     Private headers As DataTable
-    ''' <summary>前の明細の TitleKbn</summary>
-    Private titleKbn As Object
 
     Public Sub New()
         MyBase.New()
@@ -73,9 +71,7 @@ Public Class ZaiBmRengetsuOutputEdit
 
     ''' <summary>部の変わる明細（製造原価の部の初め）は新しいページから</summary>
     Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
-        Dim kbn As Object = Me.Fields("TitleKbn").Value
-        Detail.NewPage = If(titleKbn IsNot Nothing AndAlso Not Object.Equals(kbn, titleKbn), GrapeCity.ActiveReports.SectionReportModel.NewPage.Before, GrapeCity.ActiveReports.SectionReportModel.NewPage.None)
-        titleKbn = kbn
+        NewPageByPart(Me.Fields("TitleKbn").Value)
     End Sub
 
 End Class

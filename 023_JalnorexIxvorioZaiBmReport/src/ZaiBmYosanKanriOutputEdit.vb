@@ -16,8 +16,6 @@ Public Class ZaiBmYosanKanriOutputEdit
     Private bumon As String
     ''' <summary>製造原価の部の表題（ヘッダの ShoTitle）</summary>
     Private shoTitle As String
-    ''' <summary>前の明細の予算管理区分（0 損益計算書、1 製造原価報告書）</summary>
-    Private yosanKanriKbn As Object
 
     Public Sub New()
         MyBase.New()
@@ -65,9 +63,7 @@ Public Class ZaiBmYosanKanriOutputEdit
 
     ''' <summary>部の変わる明細（製造原価の部の初め）は新しいページから</summary>
     Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
-        Dim kbn As Object = Me.Fields("YosanKanriKbn").Value
-        Detail.NewPage = If(yosanKanriKbn IsNot Nothing AndAlso Not Object.Equals(kbn, yosanKanriKbn), GrapeCity.ActiveReports.SectionReportModel.NewPage.Before, GrapeCity.ActiveReports.SectionReportModel.NewPage.None)
-        yosanKanriKbn = kbn
+        NewPageByPart(Me.Fields("YosanKanriKbn").Value)
     End Sub
 
 End Class

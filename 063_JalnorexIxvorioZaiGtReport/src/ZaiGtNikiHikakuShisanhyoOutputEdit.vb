@@ -16,8 +16,6 @@ Public Class ZaiGtNikiHikakuShisanhyoOutputEdit
     Private komonsakiName As String
     ''' <summary>製造原価報告書の表題（ヘッダの ChohyoFukudai）</summary>
     Private chohyoFukudai As String
-    ''' <summary>前の明細が製造原価の部（HyoKbn 5）か</summary>
-    Private seizoGenka As Object
 
     Public Sub New()
         MyBase.New()
@@ -54,9 +52,7 @@ Public Class ZaiGtNikiHikakuShisanhyoOutputEdit
 
     ''' <summary>製造原価の部は新しいページから</summary>
     Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
-        Dim seizo As Object = (Convert.ToString(Me.Fields("HyoKbn").Value) = "5")
-        Detail.NewPage = If(seizoGenka IsNot Nothing AndAlso Not Object.Equals(seizo, seizoGenka), GrapeCity.ActiveReports.SectionReportModel.NewPage.Before, GrapeCity.ActiveReports.SectionReportModel.NewPage.None)
-        seizoGenka = seizo
+        NewPageByPart(Convert.ToString(Me.Fields("HyoKbn").Value) = "5")
     End Sub
 
 End Class

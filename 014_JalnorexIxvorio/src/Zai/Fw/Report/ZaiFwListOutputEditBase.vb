@@ -28,6 +28,8 @@ Namespace Zai.Fw.Report
         Private m_HeaderCount As Integer
         ''' <summary>数値の列の項目とその基本書式（ReportStart で出力スタイルの符号の書式にする）</summary>
         Private ReadOnly m_Formats As New Dictionary(Of TextBox, String)()
+        ''' <summary>前の明細の部（NewPageByPart に渡した値）</summary>
+        Private m_Part As Object
 
         Public Sub New()
             MyBase.New()
@@ -66,6 +68,12 @@ Namespace Zai.Fw.Report
             For Each f As KeyValuePair(Of TextBox, String) In m_Formats
                 f.Key.OutputFormat = GetOutputFormat(f.Value)
             Next
+        End Sub
+
+        ''' <summary>帳票の部（part：損益計算書、製造原価報告書など）の変わる明細を新しいページから始める（明細の Format で呼ぶ）</summary>
+        Protected Sub NewPageByPart(ByVal part As Object)
+            Detail.NewPage = If(m_Part IsNot Nothing AndAlso Not Object.Equals(part, m_Part), NewPage.Before, NewPage.None)
+            m_Part = part
         End Sub
 
         ''' <summary>帳票名を設定する</summary>
