@@ -656,10 +656,11 @@ INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, 
 -- voucher of more than one line, such as one whose outside tax stands on a line of its own; 068's bank mapping offers it)
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'Genkin', N'11', N'0', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeYokin', N'12', N'0', N'zai01', N'2026-04-01');
--- the cash-and-deposits block of the closing statements (032 ZaiKsCreateChukanKessanBusinessLogic.ProcSosai drops the
--- balance-sheet lines under its element other than the cash and deposit lines; with no such element every balance-sheet
--- line fell under it): the seeded cash account's element, the plainest block (the deposits' '12' shares no longer head)
-INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeGenkinYokin', N'11', N'0', N'zai01', N'2026-04-01');
+-- the cash-and-deposits block 現金預金: cash ('11') and deposits ('12'); 02-57's cash-book range guide lists the accounts
+-- under it (089 frmZaiFwKamokuGuide), the trend and business-condition workbooks total it (032
+-- ZaiKsTaishakuSonekiSuiihyoOutputCreateLogic, ZaiKsKeieiJotaiBunsekiOutputCreateLogic), and the closing statements keep
+-- only its cash and deposit lines (032 ZaiKsCreateChukanKessanBusinessLogic.ProcSosai)
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeGenkinYokin', N'11', N'0', N'zai01', N'2026-04-01'), (N'0001', 1, N'RangeGenkinYokin', N'12', N'0', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeSuitochoEigyoSaiken', N'13', N'0', N'zai01', N'2026-04-01');
 -- trade receivables as the trend and business-condition workbooks list them (032 ZaiKsTaishakuSonekiSuiihyoOutputCreateLogic, ZaiKsKeieiJotaiBunsekiOutputCreateLogic read "RangeEigyoSaiken")
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeEigyoSaiken', N'13', N'0', N'zai01', N'2026-04-01');

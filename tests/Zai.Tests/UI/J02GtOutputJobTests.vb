@@ -52,11 +52,20 @@ Public Class J02GtOutputJobTests
         Assert.Matches(New Regex("Kingaku\(\d+\): +121,000"), result.Text)
     End Sub
 
+    ''' <summary>02-57 出納帳 with 範囲指定 131 to 131 (typed, Enter through the boxes: an empty 至 takes the 自): 普通預金's 預金出納帳 with the voucher.</summary>
     <Fact>
     Public Sub CashBookPrintsTheVoucher()
-        Dim result = Print("mnuGtSuitochoOutput", "ZaiGtSuitochoOutputEdit", "uclFromOutputMonth uclToOutputMonth")
-        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors))
+        Dim result = Print("mnuGtSuitochoOutput", "ZaiGtSuitochoOutputEdit", "uclFromOutputMonth uclToOutputMonth",
+                           Sub(screen)
+                               DirectCast(screen.Controls.Find("optOutputKamoku1", True).Single(), RadioButton).Checked = True
+                               screen.Controls.Find("uclKamokuCodeShiteiFrom", True).Single().Controls.Find("txtKamokuCode", True).OfType(Of Jalnorex.Ixvorio.Framework.UI.JalnorexTextEditor)().Single().Focus()
+                               Application.DoEvents()
+                               J02SwJobTests.Keyboard(screen, "131~~~")
+                           End Sub)
+        Assert.True(result.Errors.Count = 0 AndAlso result.Messages.Count = 0, String.Join(Environment.NewLine, result.Errors.Concat(result.Messages)))
         Assert.NotNull(result.Text)
+        Assert.Contains("Title: 預金出納帳", result.Text)
+        Assert.Contains("KanjoKamokuCode: 131", result.Text)
         Assert.Contains("J02売上", result.Text)
         Assert.Contains("121,000", result.Text)
     End Sub
