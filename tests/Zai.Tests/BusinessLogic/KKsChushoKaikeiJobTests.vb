@@ -1,29 +1,36 @@
+Imports System.IO
 Imports Jalnorex.Ixvorio.Framework.UI
 
 Namespace BusinessLogic
 
     ''' <summary>
     ''' 09-33 中小会計要領チェックリスト (mnuKsChushoKaikeiOutput, 006 frmZaiKsChushoKaikeiYoryoCheckListOutput): the
-    ''' submission date typed into its date box, F9 with its one output (Excel): the checklist prints the client's fiscal year, the date and the
-    ''' office that prepares it.
+    ''' submission date typed into its date box, F9 with its one output (Excel): the checklist's workbook holds, on the
+    ''' sheet of its title, the client, its representative, its fiscal year, the date and the office that prepares it.
     ''' </summary>
     <Collection("Database")>
     Public Class KKsChushoKaikeiJobTests
 
         <Fact>
-        Public Sub ChecklistPrintsTheFiscalYearTheDateAndTheOffice()
+        Public Sub ChecklistWritesTheClientItsRepresentativeTheFiscalYearTheDateAndTheOffice()
+            Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
+            Directory.CreateDirectory(dir)
+            Dim before = Directory.GetFiles(dir)
             Dim job As New BMenuJob(Function(f) False)
-            Dim reports As String() = Printed.Reports("ZaiKsChushoKaikeiOutputEdit",
-                Sub() job.Run("mnuKsChushoKaikeiOutput", Sub(screen)
-                                                             Dim d As JalnorexDateTimeEditor2 = DirectCast(screen.Controls.Find("txtTeishutsuDate", True).Single(), JalnorexDateTimeEditor2)
-                                                             d.cmbEra.Text = "令和" : d.cmbYear.Text = "9" : d.cmbMonth.Text = "5" : d.cmbDay.Text = "20"
-                                                             BMenuJob.Press(screen, 9)
-                                                         End Sub))
+            job.Run("mnuKsChushoKaikeiOutput", Sub(screen)
+                                                   Dim d As JalnorexDateTimeEditor2 = DirectCast(screen.Controls.Find("txtTeishutsuDate", True).Single(), JalnorexDateTimeEditor2)
+                                                   d.cmbEra.Text = "令和" : d.cmbYear.Text = "9" : d.cmbMonth.Text = "5" : d.cmbDay.Text = "20"
+                                                   BMenuJob.Press(screen, 9)
+                                               End Sub)
             Assert.Empty(job.Errors)
-            Dim text As String = Assert.Single(reports)
-            Assert.Contains("令和 9年 5月20日", text)
-            Assert.Contains("令和 8年 4月 1日", text)
-            Assert.Contains("テスト会計事務所", text)
+            Using xls As New ExcelCreator.XlsCreator()
+                xls.ReadBook(Assert.Single(Directory.GetFiles(dir, "ZaiKsChushoKaikeiOutputEdit-*.xlsx").Except(before)))
+                Assert.Equal("中小企業の会計に関する基本要領の適用に関するチェックリスト", xls.SheetName)
+                Dim line = Function(caption As String) xls.Cell("B" & Enumerable.Range(1, 20).First(Function(r) xls.Cell("A" & r).Str = caption)).Str
+                Assert.Equal("サンプル商事株式会社|山田 太郎|令和 9年 5月20日", line("会社名") & "|" & line("代表者") & "|" & line("提出日"))
+                Assert.Contains("令和 8年 4月 1日", line("事業年度"))
+                Assert.Contains("テスト会計事務所", line("事務所"))
+            End Using
         End Sub
 
         ''' <summary>印刷 (F9) with the submission date left as the screen opens (its era only): the date box marks its year and says, under it, what is wrong.</summary>
