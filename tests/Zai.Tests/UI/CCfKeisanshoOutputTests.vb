@@ -4,10 +4,10 @@ Imports Jalnorex.Ixvorio.Framework.DataAccess
 ''' <summary>
 ''' The cash-flow statements (048 frmZaiCfKeisanshoOutput, mnuCfKeisanshoOutput, and the three-period one,
 ''' frmZaiCf3kiHikakuCFKeisanshoOutput, mnuCf3kiHikakuCFKeisanshoOutput): F9 works out each cash-flow item
-''' from the accounts linked to it and prints it with Excel chosen (their only edits, 050 ..._exl): the
-''' seeded detail item 営業収入 (2), linked to an account's current balance of 12,345, is written on its line with
-''' that amount as the current period's. Each test writes the account's cash-flow copy, its financial
-''' balance and the link (account key 9397) and removes them, and the balances F9 stores, at the end.
+''' from the accounts linked to it and prints it with Excel chosen (their only edits, 050 ..._exl). 08-51 after
+''' 08-31 has taken in the vouchers; the three-period one with the seeded detail item 営業収入 (2) linked to an
+''' account's current balance of 12,345 (account key 9397, its cash-flow copy, balance and link written and
+''' removed, and the balances F9 stores), written on its line as the current period's.
 ''' </summary>
 <Collection("Database")>
 Public Class CCfKeisanshoOutputTests
@@ -50,14 +50,30 @@ Public Class CCfKeisanshoOutputTests
         Return written
     End Function
 
-    ''' <summary>The statement: the item's name in column E, its amount in column H.</summary>
+    ''' <summary>08-51 after 08-31 took in the April vouchers 普通預金 / 売上高 110,000 and 材料仕入高 / 普通預金 10,000: 811's debit
+    ''' under 仕入支出 as 611's would be, and the operating cash flow (the subtotal's name in column D) the sale less it.</summary>
     <Fact>
-    Public Sub StatementWritesTheItemWithItsLinkedBalance()
+    Public Sub StatementCountsTheVouchersInTheOperatingCashFlow()
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
+        Directory.CreateDirectory(dir)
+        Dim before = Directory.GetFiles(dir)
+        Dim job As New BMenuJob(Function(f) False)
+        Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 99851, 0, '0', @p0, 25, 10000, 2, 10000, 10000)", New Date(2026, 4, 10))
+        Try
+            CCfPeriodReportsTests.AfterPeriod(Sub() job.Run("mnuCfKeisanshoOutput", Sub(frm)
+                                                                                      DirectCast(frm.Controls.Find("optExcel", True)(0), RadioButton).Checked = True
+                                                                                      BMenuJob.Press(frm, 9)
+                                                                                  End Sub))
+        Finally
+            Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99851")
+        End Try
+        Assert.Empty(job.Errors)
+        Dim book As String = Directory.GetFiles(dir, "ZaiCfKeisanshoOutputEdit-*.xlsx").Except(before).SingleOrDefault()
+        Assert.True(book IsNot Nothing, "no statement was written")
         Using xls As New ExcelCreator.XlsCreator()
-            xls.ReadBook(PrintWithLinkedBalance("mnuCfKeisanshoOutput", "ZaiCfKeisanshoOutputEdit"))
-            Dim line As Integer = Enumerable.Range(6, 20).FirstOrDefault(Function(r) Convert.ToString(xls.Cell("E" & r).Value) = "営業収入")
-            Assert.True(line > 0, "the item is on no line")
-            Assert.Equal(12345D, Convert.ToDecimal(xls.Cell("H" & line).Value))
+            xls.ReadBook(book)
+            Dim amount = Function(column As String, name As String) Convert.ToDecimal(xls.Cell("H" & Enumerable.Range(6, 20).First(Function(r) Convert.ToString(xls.Cell(column & r).Value) = name)).Value)
+            Assert.Equal("110000|-10000|100000", amount("E", "営業収入") & "|" & amount("E", "仕入支出") & "|" & amount("D", "営業活動によるキャッシュ・フロー"))
         End Using
     End Sub
 
