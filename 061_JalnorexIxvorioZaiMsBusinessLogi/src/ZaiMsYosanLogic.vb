@@ -89,6 +89,10 @@ Public Class ZaiMsYosanLogic
 
         For Each id As Integer In bumonNaibuID.Distinct()
             Dim kamokuDs As CZaiBumonKamokuYosanData = Me.SelectBumonKamokuYosan(userContext, id, kiKbn)
+            ' 任意集計先（部門配賦集計の区分"2"）の予算は、集計する部門の予算を加えた額
+            For Each shukei As DataRow In New Zai.Fw2.DataAccess.ZaiFw2BumonHaifuShukeiDac().SelectInfoFw2KyotsuhiBumon(userContext.JimushoID, userContext.Komonsaki.NaibuID, "2").Tables(0).Select("BumonNaibuID = " & id)
+                AddYosanGaku(kamokuDs, Me.SelectBumonKamokuYosan(userContext, CInt(shukei("HaihusakiBumonNaibuID")), kiKbn))
+            Next
             Dim gokeiDs As CZaiBumonGokeiKamokuYosanData = CType(gokeiDac.SelectInfoMsGokeiKamokuYosan(userContext, id), CZaiBumonGokeiKamokuYosanData)
 
             ShukeiGokeiYosan(kamokuDs.C_ZaiBumonKamokuYosan.Select(), gokeiDs.C_ZaiBumonGokeiKamokuYosan.Select())
@@ -146,6 +150,20 @@ Public Class ZaiMsYosanLogic
             nenGaku += gaku
         Next
         row("NenYosanGaku") = nenGaku
+    End Sub
+
+    ''' <summary>
+    ''' 集計する部門の勘定科目予算を、同じ勘定科目の行に加えます。
+    ''' </summary>
+    Private Sub AddYosanGaku(ByVal ds As CZaiBumonKamokuYosanData, ByVal meisaiDs As CZaiBumonKamokuYosanData)
+        For Each meisai As DataRow In meisaiDs.C_ZaiBumonKamokuYosan.Rows
+            For Each row As DataRow In ds.C_ZaiBumonKamokuYosan.Select("KamokuNaibuID = " & NullReplace.NInt(meisai("KamokuNaibuID")))
+                row("NenYosanGaku") = NullReplace.NDec(row("NenYosanGaku")) + NullReplace.NDec(meisai("NenYosanGaku"))
+                For month As Integer = 1 To MonthCount
+                    row("YosanGaku" & month) = NullReplace.NDec(row("YosanGaku" & month)) + NullReplace.NDec(meisai("YosanGaku" & month))
+                Next
+            Next
+        Next
     End Sub
 
     Private Sub CopyYosanGaku(ByVal src As DataRow, ByVal dst As DataRow)

@@ -168,7 +168,9 @@ Public Class BBmRengetsuYosanKanriJobTests
     ''' 05-51 部門別損益計算書 with its first choice, 任意集計: a summary department (880, kind 2) whose 設定 on 05-33
     ''' 任意集計先 takes two departments (881, 882, typed into the dialog and saved by its 確認), and April vouchers of
     ''' 支払手数料 on 881 (6,060) and 882 (3,030). April, PDF, F9: the page heads 880's column first with its members' sum,
-    ''' 9,090, and the two departments' own columns after it, their ratios taken against 880's.
+    ''' 9,090, and the two departments' own columns after it, their ratios taken against 880's. Then 05-52 部門別予算管理表 with
+    ''' April's budget for 支払手数料 of 100,000 on 881 (as 05-36 saves it; it takes none for 880), 任意集計 chosen: 880's page
+    ''' prints its members' budget, 100 (thousand yen), beside their 9,090.
     ''' </summary>
     <Fact>
     Public Sub SummaryDepartmentsColumnSumsItsMembers()
@@ -182,6 +184,7 @@ Public Class BBmRengetsuYosanKanriJobTests
                                     Return False
                                 End Function)
         Dim reports As String() = Nothing
+        Dim budget As String() = Nothing
         ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}},
             Sub()
                 Try
@@ -205,7 +208,16 @@ Public Class BBmRengetsuYosanKanriJobTests
                                                         DirectCast(screen.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
                                                         BMenuJob.Press(screen, 9)
                                                     End Sub))
+                    Db.Exec("INSERT INTO M_ZaiBumonYosan (JimushoID, NaibuID, BumonNaibuID, KamokuNaibuID, KiKbn, YosanGaku1) VALUES ('0001', 1, 99642, 7, '1', 100000)")
+                    budget = Printed.Reports("ZaiBmYosanKanriOutputEditControl", Sub() job.Run("mnuBmYosanKanriOutput", Sub(screen)
+                                                        DirectCast(screen.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                                        DirectCast(screen.Controls.Find("uclToOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                                        DirectCast(screen.Controls.Find("optBumonHanniSelect1", True).Single(), RadioButton).Checked = True
+                                                        DirectCast(screen.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                                        BMenuJob.Press(screen, 9)
+                                                    End Sub))
                 Finally
+                    Db.Exec("DELETE FROM M_ZaiBumonYosan WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = 99642")
                     Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (99641, 99642)")
                     Db.Exec("DELETE FROM M_ZaiBumonKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID IN (99641, 99642, 99643)")
                     Db.Exec("DELETE FROM M_ZaiBumonHaifuShukei WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = 99641")
@@ -220,6 +232,9 @@ Public Class BBmRengetsuYosanKanriJobTests
         Next
         ' The ratios taken against the summary department's sum (before: 第一部門 first at 100.0, 第二部門 at 50.0).
         Assert.Matches("KamokuName: 支払手数料\n.*RuikeiKingaku1: 9,090\n.*Koseihi1: 100.0\n.*RuikeiKingaku2: 6,060\n.*Koseihi2: 66.7\n.*RuikeiKingaku3: 3,030\n.*Koseihi3: 33.3\n", text.Replace(vbCrLf, vbLf))
+        ' 880's budget is its members' (before: 0, its own, which 05-36 takes none of).
+        Assert.Contains("txtBumonName: 880 集計部門", Assert.Single(budget))
+        Assert.Matches("KamokuName: 支払手数料\n.*TogetsuHassei: 9,090\n.*TogetsuYosan: 100\n", budget(0).Replace(vbCrLf, vbLf))
     End Sub
 
     ''' <summary>
