@@ -8,7 +8,7 @@ Imports Jalnorex.Ixvorio.Framework.Report.Engine
 ''' cash-flow items name them). The ratio rows, whose cells the edit only formats, stay empty.
 ''' </summary>
 Public Class ZaiCfBunsekiHyoOutputEdit
-    Inherits ExcelForm
+    Implements ExcelForm
 
     ''' <summary>The analysis sheet: row and caption of each row the edit writes (column B, left of the periods' columns)</summary>
     Private Shared ReadOnly BunsekiHyo As String() = {
@@ -22,7 +22,7 @@ Public Class ZaiCfBunsekiHyoOutputEdit
         "33:（千円）", "34:営業活動によるキャッシュ・フロー", "39:投資活動によるキャッシュ・フロー", "44:財務活動によるキャッシュ・フロー",
         "49:現金及び現金同等物の増減額", "54:現金及び現金同等物の期首残高"}
 
-    Public Overrides Sub Lay(ByVal book As ExcelCreator.XlsCreator)
+    Public Sub Lay(ByVal book As ExcelCreator.XlsCreator) Implements ExcelForm.Lay
         book.SheetName = "３期キャッシュ・フロー分析表"
         Caption(book, BunsekiHyo)
         book.SheetNo = book.AddSheet("３期キャッシュ・フロー合計表")

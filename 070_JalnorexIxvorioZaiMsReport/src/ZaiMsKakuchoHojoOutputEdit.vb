@@ -8,7 +8,7 @@ Imports Jalnorex.Ixvorio.Framework.Report.Engine
 ''' and deletes at the end), the captions of the columns the edit writes, in the words of the data's column names.
 ''' </summary>
 Public Class ZaiMsKakuchoHojoOutputEdit
-    Inherits ExcelForm
+    Implements ExcelForm
 
     ''' <summary>Each sheet: its name, then cell:caption of its captions (above the edit's start row, StartIndexUchiwakesho)</summary>
     Private Shared ReadOnly Layouts As String()() = {
@@ -25,7 +25,7 @@ Public Class ZaiMsKakuchoHojoOutputEdit
         New String() {"借入金及び支払利子の内訳書", "G5:関係", "I5:所在地"},
         New String() {"地代家賃等の内訳書 ", "G5:物件の所在地", "I5:支払対象期間", "G6:貸主の名称・所在地", "I6:摘要"}}
 
-    Public Overrides Sub Lay(ByVal book As ExcelCreator.XlsCreator)
+    Public Sub Lay(ByVal book As ExcelCreator.XlsCreator) Implements ExcelForm.Lay
         For i As Integer = 0 To Layouts.Length - 1
             If i = 0 Then
                 book.SheetName = Layouts(i)(0)

@@ -61,11 +61,13 @@ Public Class CCfKeisanshoOutputTests
         End Using
     End Sub
 
-    ''' <summary>The three-period statement: the item's name in column B or C, its current-period amount in column L.</summary>
+    ''' <summary>The three-period statement: its title and the periods' names over their columns (as its PDF prints them), the
+    ''' item's name in column B or C, its current-period amount in column L.</summary>
     <Fact>
     Public Sub ThreePeriodStatementWritesTheItemsCurrentPeriodAmount()
         Using xls As New ExcelCreator.XlsCreator()
             xls.ReadBook(PrintWithLinkedBalance("mnuCf3kiHikakuCFKeisanshoOutput", "ZaiCf3kiHikakuCFKeisanshoOutputEdit"))
+            Assert.Equal("３期比較キャッシュ・フロー計算書|前々期|前期|当期", String.Join("|", {"D1", "H5", "K5", "N5"}.Select(Function(c) Convert.ToString(xls.Cell(c).Value))))
             Dim line As Integer = Enumerable.Range(7, 20).FirstOrDefault(Function(r) Convert.ToString(xls.Cell("B" & r).Value) = "営業収入" OrElse Convert.ToString(xls.Cell("C" & r).Value) = "営業収入")
             Assert.True(line > 0, "the item is on no line")
             Assert.Equal(12345D, Convert.ToDecimal(xls.Cell("L" & line).Value))
