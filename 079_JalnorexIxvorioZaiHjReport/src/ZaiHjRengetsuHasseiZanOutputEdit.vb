@@ -26,6 +26,9 @@ Public Class ZaiHjRengetsuHasseiZanOutputEdit
         Dim ruikei As String = If(kind = "借方", "KarikataRuikei", If(kind = "貸方", "KashikataRuikei", If(kind = "残高", Nothing, "HasseiRuikei")))
         Dim kishu As Boolean = Not IsDBNull(header("KishuOutKbn")) AndAlso CInt(header("KishuOutKbn")) = 1
         If IsDBNull(header("RuikeiOutKbn")) OrElse CInt(header("RuikeiOutKbn")) <> 1 Then ruikei = Nothing
+        ' 累計 しない (B/S accounts, 残高): no 累計 column, neither its heading nor its box.
+        Me.Sections("PageHeader").Controls("lblRuikei").Visible = ruikei IsNot Nothing
+        Me.Sections("Detail").Controls("Ruikei").Visible = ruikei IsNot Nothing
         Dim table As DataTable = NewTable(New String() {"HojoCode", "HojoHyojiName"}, New String() {"KishuZandaka"}.Concat(Months).Concat(New String() {"Ruikei"}).ToArray())
         Dim lines = data.NenkanShukeiMeisaiDs.C_ZaiRengetsuOutputMeisai.Rows.Cast(Of DataRow)().Select(Function(r) New Object() {r("HojoCode"), r("HojoHyojiName"), r}).Concat(
                     data.NenkanShukeiGokeiDs.C_ZaiRengetsuOutputGokei.Rows.Cast(Of DataRow)().Select(Function(r) New Object() {DBNull.Value, "合計", r}))

@@ -38,7 +38,7 @@ Public Class CHjSubAccountTests
             row("HyojiName") = "補助" & CStr(k(0))
             row("YosoKbn") = "0"
             row("KariKashiKbn") = k(1)
-            row("BSPLKbn") = "0"
+            row("BSPLKbn") = If(k(1) = "0", "B", "P")
             row("TotalHyoKbn") = "0"
             row("TotalSeifuKbn") = "P"
             row("ShukeisakiNaibuID") = 9399
@@ -105,7 +105,8 @@ Public Class CHjSubAccountTests
 
     ''' <summary>
     ''' mnuHjRengetsuOutput (type 発生, every sub-account): the account typed, PDF, F9; the sub-account's line of the
-    ''' report carries the voucher in the period's second month, the header the month typed (March) in its fiscal year.
+    ''' report carries the voucher in the period's second month, the header the month typed (March) in its fiscal year;
+    ''' a B/S account's report has no 累計 column (the logic's RuikeiOutKbn しない).
     ''' </summary>
     <Fact>
     Public Sub RengetsuPrintsTheSubAccountsMonthAmount()
@@ -118,6 +119,7 @@ Public Class CHjSubAccountTests
                                   Assert.Contains("補助得意先", text)
                                   Assert.Contains("54,321", text)
                                   Assert.Contains("補助9371  令和 9年 3月分  自 令和 8年 4月 1日  至 令和 9年 3月31日", text)
+                                  Assert.DoesNotContain("累計", text)
                                   Assert.Empty(Printed.PastTheEdge(text))
                               End Sub)
     End Sub
