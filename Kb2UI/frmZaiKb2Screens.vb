@@ -43,8 +43,8 @@ Public Class frmZaiKb2HikakuSonnekiBunkiten
         header.HyojiHeaderZenki = "前期"
         header.HyojiHeaderToki = "当期"
         ' The summary figures the report prints as amounts: the sales line's (the first line) current and prior amounts
-        ' and growth of the month and of the cumulative; the marginal-profit, fixed-cost and year-end figures, which no
-        ' two-period line holds, are 0.
+        ' and growth of the month and of the cumulative; the marginal-profit and fixed-cost figures below; the year-end
+        ' ones, which no two-period line holds, are 0.
         For Each column As DataColumn In d.Header.C_ZaiKb2HikakuSonnekiBunkitenHeader.Columns
             If column.ColumnName.StartsWith("Com") AndAlso Not column.ColumnName.EndsWith("Text") AndAlso column.DataType Is GetType(String) Then header(column) = "0"
         Next
@@ -56,6 +56,19 @@ Public Class frmZaiKb2HikakuSonnekiBunkiten
                 If Not IsDBNull(sales(pair(1))) Then header(pair(0)) = Convert.ChangeType(sales(pair(1)), header.Table.Columns(pair(0)).DataType)
             Next
         End If
+        ' 限界利益・固定費・差引 of the month, of the cumulative and of the year end (its cumulative): the expenses' (P/L
+        ' accounts of the debit side) balances split into the fixed part (balance × the account's ratio of 06's
+        ' 固定費比率入力) and the variable part, as 026 reads them (GetKamokuZandakaAndKoteihiInfo); 限界利益 = sales less
+        ' the variable part, 差引 = 限界利益 less the fixed part.
+        Dim expenses = New Jalnorex.Ixvorio.Zai.Fw2.UI.ServiceGateway.ZaiFw2ZandakaLogicGW().GetKamokuZandakaAndKoteihiInfo(Me.UserContext, 1).C_ZaiKamokuZandakaAndKoteihi.Select("BSPLKbn = 'P' AND KariKashiKbn = '0'")
+        For Each pair As String() In {({"Togetsu", "Togetsu", ""}), ({"Ruikei", "Ruikei", "Ruikei"}), ({"Kessan", "Ruikei", "Ruikei"})}
+            Dim suffix As String = pair(2) & tsukisu & If(kessanShiwake, "", "KessanNashi")
+            Dim koteihi As Decimal = expenses.Sum(Function(r) CDec(If(IsDBNull(r("Koteihi" & suffix)), 0D, r("Koteihi" & suffix))))
+            Dim genkaiRieki As Decimal = CDec(header("Com" & pair(1) & "Uriage")) - expenses.Sum(Function(r) CDec(If(IsDBNull(r("Hendohi" & suffix)), 0D, r("Hendohi" & suffix))))
+            header("Com" & pair(0) & "GenkaiRieki") = genkaiRieki
+            header("Com" & pair(0) & "KoteiHi") = koteihi
+            header("Com" & pair(0) & "SashihikiGaku") = genkaiRieki - koteihi
+        Next
         d.Header.C_ZaiKb2HikakuSonnekiBunkitenHeader.AddC_ZaiKb2HikakuSonnekiBunkitenHeaderRow(header)
         For Each month As DataTable In months
             CopyRows(month, d.Data.Tables(0), {"ZennenHassei", "TogetsuZenKingaku"}, {"ZennenHasseiUriageHi", "TogetsuZenKoseihi"},
@@ -73,9 +86,13 @@ Public Class frmZaiKb2HikakuSonnekiBunkiten
         uclZenki.Categories.AddRange(Names(table))
         uclZenki.AddSeries("前期当月", Values(table, "ZennenHassei"))
         uclZenki.AddSeries("前期累計", Values(table, "ZennenRuikei"))
-        uclGraph.Categories.AddRange(Names(table))
-        uclGraph.AddSeries("当期当月", Values(table, "TogetsuHassei"))
-        uclGraph.AddSeries("当期累計", Values(table, "TogetsuRuikei"))
+        ' Beside the lines, the current period's 限界利益, 固定費, 差引 and break-even sales (固定費 / 限界利益率) of the header
+        Dim header = DirectCast(data, ZaiKb2HikakuSonnekiBunkitenData).Header.C_ZaiKb2HikakuSonnekiBunkitenHeader(0)
+        Dim bunkiten As Func(Of String, Decimal?()) = Function(ki) {CDec(header("Com" & ki & "GenkaiRieki")), CDec(header("Com" & ki & "KoteiHi")), CDec(header("Com" & ki & "SashihikiGaku")),
+            If(CDec(header("Com" & ki & "GenkaiRieki")) = 0D, New Decimal?(), CDec(header("Com" & ki & "KoteiHi")) * CDec(header("Com" & ki & "Uriage")) / CDec(header("Com" & ki & "GenkaiRieki")))}
+        uclGraph.Categories.AddRange(Names(table).Concat({"限界利益", "固定費", "差引", "損益分岐点売上高"}))
+        uclGraph.AddSeries("当期当月", Values(table, "TogetsuHassei").Concat(bunkiten("Togetsu")))
+        uclGraph.AddSeries("当期累計", Values(table, "TogetsuRuikei").Concat(bunkiten("Ruikei")))
     End Sub
 
 End Class

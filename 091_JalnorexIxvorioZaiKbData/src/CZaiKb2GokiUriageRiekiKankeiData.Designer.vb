@@ -505,7 +505,7 @@ Partial Public Class CZaiKb2GokiUriageRiekiKankeiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiKb2GokiUriageRiekiKankeiRow(ByVal HyojiName As String, ByVal YonkiMaeKingaku As Decimal, ByVal YonkiMaeUriageHi As Integer, ByVal SankiMaeKingaku As Decimal, ByVal SankiMaeUriageHi As Integer, ByVal SankiMaeZennenHi As Integer, ByVal ZenzenkiKingaku As Decimal, ByVal ZenzenkiUriageHi As Integer, ByVal ZenzenkiZennenHi As Integer, ByVal ZennenKingaku As Decimal, ByVal ZenkiUriageHi As Integer, ByVal ZenkiZennenHi As Integer, ByVal Kingaku As Decimal, ByVal UriageHi As Integer, ByVal ZennenHi As Integer, ByVal KomokuShikibetsuID As Integer) As C_ZaiKb2GokiUriageRiekiKankeiRow
+        Public Overloads Function AddC_ZaiKb2GokiUriageRiekiKankeiRow(ByVal HyojiName As String, ByVal YonkiMaeKingaku As Decimal, ByVal YonkiMaeUriageHi As Decimal, ByVal SankiMaeKingaku As Decimal, ByVal SankiMaeUriageHi As Decimal, ByVal SankiMaeZennenHi As Decimal, ByVal ZenzenkiKingaku As Decimal, ByVal ZenzenkiUriageHi As Decimal, ByVal ZenzenkiZennenHi As Decimal, ByVal ZennenKingaku As Decimal, ByVal ZenkiUriageHi As Decimal, ByVal ZenkiZennenHi As Decimal, ByVal Kingaku As Decimal, ByVal UriageHi As Decimal, ByVal ZennenHi As Decimal, ByVal KomokuShikibetsuID As Integer) As C_ZaiKb2GokiUriageRiekiKankeiRow
             Dim rowC_ZaiKb2GokiUriageRiekiKankeiRow As C_ZaiKb2GokiUriageRiekiKankeiRow = CType(Me.NewRow,C_ZaiKb2GokiUriageRiekiKankeiRow)
             Dim columnValuesArray() As Object = New Object() {HyojiName, YonkiMaeKingaku, YonkiMaeUriageHi, SankiMaeKingaku, SankiMaeUriageHi, SankiMaeZennenHi, ZenzenkiKingaku, ZenzenkiUriageHi, ZenzenkiZennenHi, ZennenKingaku, ZenkiUriageHi, ZenkiZennenHi, Kingaku, UriageHi, ZennenHi, KomokuShikibetsuID}
             rowC_ZaiKb2GokiUriageRiekiKankeiRow.ItemArray = columnValuesArray
@@ -555,31 +555,31 @@ Partial Public Class CZaiKb2GokiUriageRiekiKankeiData
             MyBase.Columns.Add(Me.columnHyojiName)
             Me.columnYonkiMaeKingaku = New Global.System.Data.DataColumn("YonkiMaeKingaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnYonkiMaeKingaku)
-            Me.columnYonkiMaeUriageHi = New Global.System.Data.DataColumn("YonkiMaeUriageHi", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnYonkiMaeUriageHi = New Global.System.Data.DataColumn("YonkiMaeUriageHi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnYonkiMaeUriageHi)
             Me.columnSankiMaeKingaku = New Global.System.Data.DataColumn("SankiMaeKingaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSankiMaeKingaku)
-            Me.columnSankiMaeUriageHi = New Global.System.Data.DataColumn("SankiMaeUriageHi", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSankiMaeUriageHi = New Global.System.Data.DataColumn("SankiMaeUriageHi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSankiMaeUriageHi)
-            Me.columnSankiMaeZennenHi = New Global.System.Data.DataColumn("SankiMaeZennenHi", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSankiMaeZennenHi = New Global.System.Data.DataColumn("SankiMaeZennenHi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSankiMaeZennenHi)
             Me.columnZenzenkiKingaku = New Global.System.Data.DataColumn("ZenzenkiKingaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenzenkiKingaku)
-            Me.columnZenzenkiUriageHi = New Global.System.Data.DataColumn("ZenzenkiUriageHi", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnZenzenkiUriageHi = New Global.System.Data.DataColumn("ZenzenkiUriageHi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenzenkiUriageHi)
-            Me.columnZenzenkiZennenHi = New Global.System.Data.DataColumn("ZenzenkiZennenHi", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnZenzenkiZennenHi = New Global.System.Data.DataColumn("ZenzenkiZennenHi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenzenkiZennenHi)
             Me.columnZennenKingaku = New Global.System.Data.DataColumn("ZennenKingaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZennenKingaku)
-            Me.columnZenkiUriageHi = New Global.System.Data.DataColumn("ZenkiUriageHi", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnZenkiUriageHi = New Global.System.Data.DataColumn("ZenkiUriageHi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenkiUriageHi)
-            Me.columnZenkiZennenHi = New Global.System.Data.DataColumn("ZenkiZennenHi", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnZenkiZennenHi = New Global.System.Data.DataColumn("ZenkiZennenHi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZenkiZennenHi)
             Me.columnKingaku = New Global.System.Data.DataColumn("Kingaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKingaku)
-            Me.columnUriageHi = New Global.System.Data.DataColumn("UriageHi", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUriageHi = New Global.System.Data.DataColumn("UriageHi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUriageHi)
-            Me.columnZennenHi = New Global.System.Data.DataColumn("ZennenHi", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnZennenHi = New Global.System.Data.DataColumn("ZennenHi", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZennenHi)
             Me.columnKomokuShikibetsuID = New Global.System.Data.DataColumn("KomokuShikibetsuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKomokuShikibetsuID)
@@ -782,10 +782,10 @@ Partial Public Class CZaiKb2GokiUriageRiekiKankeiData
             End Set
         End Property
         
-        Public Property YonkiMaeUriageHi() As Integer
+        Public Property YonkiMaeUriageHi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiKb2GokiUriageRiekiKankei.YonkiMaeUriageHiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKb2GokiUriageRiekiKankei.YonkiMaeUriageHiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKb2GokiUriageRiekiKankei' にある列 'YonkiMaeUriageHi' の値は DBNull です。", e)
                 End Try
@@ -830,10 +830,10 @@ Partial Public Class CZaiKb2GokiUriageRiekiKankeiData
             End Set
         End Property
         
-        Public Property SankiMaeUriageHi() As Integer
+        Public Property SankiMaeUriageHi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiKb2GokiUriageRiekiKankei.SankiMaeUriageHiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKb2GokiUriageRiekiKankei.SankiMaeUriageHiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKb2GokiUriageRiekiKankei' にある列 'SankiMaeUriageHi' の値は DBNull です。", e)
                 End Try
@@ -854,10 +854,10 @@ Partial Public Class CZaiKb2GokiUriageRiekiKankeiData
             End Set
         End Property
         
-        Public Property SankiMaeZennenHi() As Integer
+        Public Property SankiMaeZennenHi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiKb2GokiUriageRiekiKankei.SankiMaeZennenHiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKb2GokiUriageRiekiKankei.SankiMaeZennenHiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKb2GokiUriageRiekiKankei' にある列 'SankiMaeZennenHi' の値は DBNull です。", e)
                 End Try
@@ -902,10 +902,10 @@ Partial Public Class CZaiKb2GokiUriageRiekiKankeiData
             End Set
         End Property
         
-        Public Property ZenzenkiUriageHi() As Integer
+        Public Property ZenzenkiUriageHi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiKb2GokiUriageRiekiKankei.ZenzenkiUriageHiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKb2GokiUriageRiekiKankei.ZenzenkiUriageHiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKb2GokiUriageRiekiKankei' にある列 'ZenzenkiUriageHi' の値は DBNull です。", e)
                 End Try
@@ -926,10 +926,10 @@ Partial Public Class CZaiKb2GokiUriageRiekiKankeiData
             End Set
         End Property
         
-        Public Property ZenzenkiZennenHi() As Integer
+        Public Property ZenzenkiZennenHi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiKb2GokiUriageRiekiKankei.ZenzenkiZennenHiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKb2GokiUriageRiekiKankei.ZenzenkiZennenHiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKb2GokiUriageRiekiKankei' にある列 'ZenzenkiZennenHi' の値は DBNull です。", e)
                 End Try
@@ -974,10 +974,10 @@ Partial Public Class CZaiKb2GokiUriageRiekiKankeiData
             End Set
         End Property
         
-        Public Property ZenkiUriageHi() As Integer
+        Public Property ZenkiUriageHi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiKb2GokiUriageRiekiKankei.ZenkiUriageHiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKb2GokiUriageRiekiKankei.ZenkiUriageHiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKb2GokiUriageRiekiKankei' にある列 'ZenkiUriageHi' の値は DBNull です。", e)
                 End Try
@@ -998,10 +998,10 @@ Partial Public Class CZaiKb2GokiUriageRiekiKankeiData
             End Set
         End Property
         
-        Public Property ZenkiZennenHi() As Integer
+        Public Property ZenkiZennenHi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiKb2GokiUriageRiekiKankei.ZenkiZennenHiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKb2GokiUriageRiekiKankei.ZenkiZennenHiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKb2GokiUriageRiekiKankei' にある列 'ZenkiZennenHi' の値は DBNull です。", e)
                 End Try
@@ -1046,10 +1046,10 @@ Partial Public Class CZaiKb2GokiUriageRiekiKankeiData
             End Set
         End Property
         
-        Public Property UriageHi() As Integer
+        Public Property UriageHi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiKb2GokiUriageRiekiKankei.UriageHiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKb2GokiUriageRiekiKankei.UriageHiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKb2GokiUriageRiekiKankei' にある列 'UriageHi' の値は DBNull です。", e)
                 End Try
@@ -1070,10 +1070,10 @@ Partial Public Class CZaiKb2GokiUriageRiekiKankeiData
             End Set
         End Property
         
-        Public Property ZennenHi() As Integer
+        Public Property ZennenHi() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiKb2GokiUriageRiekiKankei.ZennenHiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKb2GokiUriageRiekiKankei.ZennenHiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKb2GokiUriageRiekiKankei' にある列 'ZennenHi' の値は DBNull です。", e)
                 End Try

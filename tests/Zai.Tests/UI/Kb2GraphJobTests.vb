@@ -62,14 +62,21 @@ Public Class Kb2GraphJobTests
     End Sub
 
     ''' <summary>
-    ''' 業績推移図 with a 販管費 voucher (支払手数料 20,000 in April) beside September's sale: F9, F10, PDF and F9 print the
-    ''' five items the report lays out, 売上高 and the profit totals: 当期純損益 110,000 in September, 90,000 to September (the
-    ''' 販売費及び一般管理費 total, a sixth line, ran the report past its slots: "Index was outside the bounds of the array.",
-    ''' no file).
+    ''' 業績推移図, 五期売上・利益関係図表 and 比較損益分岐点図 with a 販管費 voucher (支払手数料 20,000 in April, its fixed-cost
+    ''' ratio 50 % as 06's 固定費比率入力 stores it) beside September's sale: F9 draws, F10, PDF and F9 print (a line with ! must
+    ''' not be there). 業績推移図: the five items the report lays out, 売上高 and the profit totals: 当期純損益 110,000 in
+    ''' September, 90,000 to September (the 販売費及び一般管理費 total, a sixth line, ran the report past its slots: "Index was
+    ''' outside the bounds of the array.", no file). 五期: 支払手数料's share of the sales to September, 18.18 (whole percents,
+    ''' 18.00, were printed). 分岐点: the month's and the cumulative 限界利益, 固定費 and 差引 (0 were printed), and the chart's
+    ''' break-even sales 10,000 / (100,000 / 110,000) = 11,000.
     ''' </summary>
-    <Fact>
-    Public Sub GyosekiSuiiPrintsItsFiveItemsBesideAnExpense()
+    <Theory>
+    <InlineData("mnuKb2GyosekiSuii", "ZaiKbGyosekiSuiiOutputEdit", "KamokuName#05: 当期純損益", "KamokuName#10: 当期純損益", "Kingaku06#05: +110,000", "Kingaku06#10: +90,000", "!販売費及び一般管理費")>
+    <InlineData("mnuKb2GokiUriageRiekiKankei", "ZaiKbGokiUriageRiekiKankeiOutputEdit", "Uriagehi5#\d+: +18\.18")>
+    <InlineData("mnuKb2HikakuSonnekiBunkiten", "ZaiKbHikakuSonnekiBunkitenOutputEdit", "Komento2#01: +110,000", "Komento2#02: +0\r?\n", "Komento2#03: +110,000", "Komento4#03: +100,000", "Komento4#04: +10,000", "Komento5#01: +90,000", "損益分岐点売上高 当期累計: 11000(\.0*)?\n")>
+    Public Sub PrintsItsFiguresBesideAnExpense(menuID As String, editName As String, ParamArray lines As String())
         Dim reports As String() = Nothing
+        Dim shown As String = ""
         Dim job As New BMenuJob(Function(f)
                                     If f.Name <> "frmZaiKb2GraphPrint" Then Return False
                                     DirectCast(f.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
@@ -79,21 +86,29 @@ Public Class Kb2GraphJobTests
         KcBasicCheckJobTests.WithSales(Sub()
                                            Try
                                                Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 8800982, 0, '0', @p0, 7, 20000, 2, 20000, 20000)", New Date(2026, 4, 15))
-                                               reports = Printed.Reports("ZaiKbGyosekiSuiiOutputEdit", Sub() job.Run("mnuKb2GyosekiSuii", Sub(screen)
-                                                                                                                                          DirectCast(screen.Controls.Find("uclShiteiTsuki", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 9
-                                                                                                                                          BMenuJob.Press(screen, 9)
-                                                                                                                                          BMenuJob.Press(screen, 10)
-                                                                                                                                      End Sub))
+                                               Db.Exec("UPDATE M_ZaiKoteihiHiritsu SET KoteihiHiritsu = 50 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 7 AND KiKbn = '1'")
+                                               reports = Printed.Reports(editName, Sub() job.Run(menuID, Sub(screen)
+                                                                                                           DirectCast(screen.Controls.Find("uclShiteiTsuki", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 9
+                                                                                                           BMenuJob.Press(screen, 9)
+                                                                                                           For Each chart As Object In Charts(screen)
+                                                                                                               For Each series As Object In DirectCast(chart.Series, IEnumerable)
+                                                                                                                   For c As Integer = 0 To chart.Categories.Count - 1
+                                                                                                                       shown &= chart.Categories(c) & " " & series.Name & ": " & Convert.ToString(series.Values(c)) & vbLf
+                                                                                                                   Next
+                                                                                                               Next
+                                                                                                           Next
+                                                                                                           BMenuJob.Press(screen, 10)
+                                                                                                       End Sub))
                                            Finally
+                                               Db.Exec("UPDATE M_ZaiKoteihiHiritsu SET KoteihiHiritsu = 0 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 7 AND KiKbn = '1'")
                                                Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 8800982")
                                            End Try
                                        End Sub)
-        Dim text As String = Assert.Single(reports)
-        Assert.Contains("KamokuName#05: 当期純損益", text)
-        Assert.Contains("KamokuName#10: 当期純損益", text)
-        Assert.DoesNotContain("販売費及び一般管理費", text)
-        Assert.Matches("Kingaku06#05: +110,000", text)
-        Assert.Matches("Kingaku06#10: +90,000", text)
+        ' The report, then what the screen's charts drew: each category's value of each series
+        Dim text As String = Assert.Single(reports) & shown
+        For Each line As String In lines
+            If line.StartsWith("!") Then Assert.DoesNotContain(line.Substring(1), text) Else Assert.Matches(line, text)
+        Next
     End Sub
 
     ''' <summary>The screen's charts</summary>
