@@ -43,8 +43,8 @@ Public Class frmZaiKb2HikakuSonnekiBunkiten
         header.HyojiHeaderZenki = "前期"
         header.HyojiHeaderToki = "当期"
         ' The summary figures the report prints as amounts: the sales line's (the first line) current and prior amounts
-        ' and growth of the month and of the cumulative; the marginal-profit and fixed-cost figures below; the year-end
-        ' ones, which no two-period line holds, are 0.
+        ' and growth of the month, of the cumulative and of the year end (its cumulative); the marginal-profit and
+        ' fixed-cost figures below; the year end's other changes, which no two-period line holds, are 0.
         For Each column As DataColumn In d.Header.C_ZaiKb2HikakuSonnekiBunkitenHeader.Columns
             If column.ColumnName.StartsWith("Com") AndAlso Not column.ColumnName.EndsWith("Text") AndAlso column.DataType Is GetType(String) Then header(column) = "0"
         Next
@@ -52,7 +52,8 @@ Public Class frmZaiKb2HikakuSonnekiBunkiten
         If months.Count > 0 AndAlso months(0).Rows.Count > 0 Then
             Dim sales As DataRow = months(0).Rows(0)
             For Each pair As String() In {({"ComTogetsuUriage", "TogetsuTokiKingaku"}), ({"ComZenkiKingakuUriage", "TogetsuZenKingaku"}), ({"ComUriageNobiRitsu", "TogetsuHiritsu"}),
-                                          ({"ComRuikeiUriage", "RuikeiTokiKingaku"}), ({"ComRuikeiZenkiKingakuUriage", "RuikeiZenKingaku"}), ({"ComRuikeiUriageNobiRitsu", "RuikeiHiritsu"})}
+                                          ({"ComRuikeiUriage", "RuikeiTokiKingaku"}), ({"ComRuikeiZenkiKingakuUriage", "RuikeiZenKingaku"}), ({"ComRuikeiUriageNobiRitsu", "RuikeiHiritsu"}),
+                                          ({"ComKessanTokiUriage", "RuikeiTokiKingaku"}), ({"ComKessanZenkiUriage", "RuikeiZenKingaku"}), ({"ComKessanUriageNobiRitsu", "RuikeiHiritsu"})}
                 If Not IsDBNull(sales(pair(1))) Then header(pair(0)) = Convert.ChangeType(sales(pair(1)), header.Table.Columns(pair(0)).DataType)
             Next
         End If
