@@ -48,6 +48,9 @@ Public Class M5GtRengetsuReportTests
         data.KingakuTanni = 0
         data.RengetsuSonnekiOutputHeaderDs = {header, New CZaiRengetsuSonnekiOutputHeaderData()}
         data.RengetsuSonnekiOutputMeisaiDs = {meisai, New CZaiRengetsuSonnekiOutputMeisaiData()}
+        ' The output style the logic hands with the figures (its cost report's title heads the cost part's page).
+        data.OutputStyle = New Jalnorex.Ixvorio.Zai.Fw.Data.ZaiOutputStyleData()
+        data.OutputStyle.M_ZaiOutputStyle.Rows.Add("0001", 1)
 
         Dim text As String = ReportPdfText.Print(context, "ZaiGtRengetsuSonnekiOutputEditControl", data)
         Assert.Matches(New Regex("^=== Page 1 / 1 ", RegexOptions.Multiline), text)

@@ -177,10 +177,14 @@ Public Class J02GtOutputJobTests
 
     ''' <summary>02-55: the April voucher's sides on 売上高 and on the assets total 資産 (lines whose sides follow the output style);
     ''' with an April materials purchase (材料仕入高 8,080 from 買掛金) the cost report follows on a page of its own, the one page
-    ''' whose header bears the cost report's title (the style's 製造原価報告書). The seed's 当期製造原価 adds into no total of the
-    ''' income statement, so the output finds the books out of balance: its balance-error dialog is answered OK, to print.</summary>
-    <Fact>
-    Public Sub TwoPeriodTrialBalancePrintsAprilsDebitsAndCredits()
+    ''' whose header bears the cost report's title (the style's 製造原価報告書); so in 02-60 and 02-62. The seed's 当期製造原価 adds
+    ''' into no total of the income statement, so the output finds the books out of balance: its balance-error dialog is answered
+    ''' OK, to print.</summary>
+    <Theory>
+    <InlineData("mnuGtNikiHikakuShisanhyoOutput", "ZaiGtNikiHikakuShisanhyoOutputEditControl")>
+    <InlineData("mnuGtRengetsuSonnekiOutput", "ZaiGtRengetsuSonnekiOutputEditControl")>
+    <InlineData("mnuGtNikiHikakuSonnekiOutput", "ZaiGtNikiHikakuSonnekiOutputEditControl")>
+    Public Sub StatementsPrintTheCostReportOnAPageOfItsOwn(menuID As String, reportClass As String)
         Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
         Using con As SqlConnection = Connection.Create("Pap05DB")
             con.Open()
@@ -189,7 +193,7 @@ Public Class J02GtOutputJobTests
                           "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
                           "VALUES ('0001', 1, @p0, 0, '0', 904, @p1, 25, 0, 8080, 8080, 0, 0, '0', '0', 0, '2', 4, 0, 8080, 8080, 0, 0, '0', '0', 0, '2', 8080, N'J02材料', 0, 1)",
                      SerialNumber + 3, New Date(2026, 4, 15))
-                result = Print("mnuGtNikiHikakuShisanhyoOutput", "ZaiGtNikiHikakuShisanhyoOutputEditControl", "uclFromOutputMonth uclToOutputMonth",
+                result = Print(menuID, reportClass, "uclFromOutputMonth uclToOutputMonth",
                                answer:=Function(f)
                                            If f.Name <> "frmZaiFw2BalanceError" Then Return False
                                            DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
@@ -201,9 +205,11 @@ Public Class J02GtOutputJobTests
         End Using
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
         Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
-        Assert.Matches(New Regex("TextBox KamokuName: 売上高\r?\n.*TextBox ZengetsuZandaka: 0\r?\n.*TextBox Karikata: 0\r?\n.*TextBox Kashikata: 110,000\r?\n"), result.Text)
-        Assert.Contains("前 期 同 月 残 高", result.Text)
-        Assert.Matches(New Regex("TextBox KamokuName: 資産\r?\n.*TextBox ZengetsuZandaka: 0\r?\n.*TextBox Karikata: 121,000\r?\n.*TextBox Kashikata: 0\r?\n"), result.Text)
+        If menuID = "mnuGtNikiHikakuShisanhyoOutput" Then
+            Assert.Matches(New Regex("TextBox KamokuName: 売上高\r?\n.*TextBox ZengetsuZandaka: 0\r?\n.*TextBox Karikata: 0\r?\n.*TextBox Kashikata: 110,000\r?\n"), result.Text)
+            Assert.Contains("前 期 同 月 残 高", result.Text)
+            Assert.Matches(New Regex("TextBox KamokuName: 資産\r?\n.*TextBox ZengetsuZandaka: 0\r?\n.*TextBox Karikata: 121,000\r?\n.*TextBox Kashikata: 0\r?\n"), result.Text)
+        End If
         Dim pages As String() = Regex.Split(result.Text, "=== Page ")
         Assert.Matches("txtKomonsakiName: サンプル商事株式会社\r?\n", pages.Single(Function(page) page.Contains("KamokuName: 売上高")))
         Assert.Contains("txtKomonsakiName: サンプル商事株式会社　製造原価報告書", pages.Single(Function(page) page.Contains("KamokuName: 材料仕入高")))
