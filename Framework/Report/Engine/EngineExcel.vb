@@ -10,6 +10,8 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
         Inherits EngineBase
 
         Private m_XlsCreator As ExcelCreator.XlsCreator
+        ''' <summary>定義体のクラスのないブックの最初のシート（帳票名の空のシート）がまだ選ばれていない</summary>
+        Private m_FormSheet As Boolean
 
         ''' <summary>出力中のブック</summary>
         Public ReadOnly Property xlsCreator As ExcelCreator.XlsCreator
@@ -31,16 +33,22 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
                     DirectCast(Activator.CreateInstance(form), ExcelForm).Lay(m_XlsCreator)
                 Else
                     m_XlsCreator.SheetName = formName
+                    m_FormSheet = True
                 End If
             End If
         End Sub
 
-        ''' <summary>出力先のシートを選ぶ（なければ加える）</summary>
+        ''' <summary>出力先のシートを選ぶ（なければ加える。定義体のないブックで初めて選ぶシートは、帳票名の空のシートをそれにする）</summary>
         Public Overrides Sub Sheet(ByVal sheetName As String)
             Dim no As Integer = FindSheet(sheetName)
-            If no < 0 Then
+            If no < 0 AndAlso m_FormSheet Then
+                no = 0
+                m_XlsCreator.SheetNo = no
+                m_XlsCreator.SheetName = sheetName
+            ElseIf no < 0 Then
                 no = m_XlsCreator.AddSheet(sheetName)
             End If
+            m_FormSheet = False
             m_XlsCreator.SheetNo = no
         End Sub
 

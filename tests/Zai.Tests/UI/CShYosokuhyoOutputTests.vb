@@ -41,6 +41,8 @@ Public Class CShYosokuhyoOutputTests
         Assert.True(book IsNot Nothing, "no workbook was written: " & String.Join(" | ", job.Messages))
         Using xls As New ExcelCreator.XlsCreator()
             xls.ReadBook(book)
+            ' The book opens on the forecast, the first of the three sheets the edit fills (no blank sheet before them).
+            Assert.Equal("三期消費税額予測表|3", xls.SheetName & "|" & xls.SheetCount)
             ' The template's named cells stand in no part: the stand-in book keeps each name in column A with its cell beside it.
             Dim named = Function(sheet As String, name As String)
                             xls.SheetNo = Enumerable.Range(0, xls.SheetCount).First(Function(i)
