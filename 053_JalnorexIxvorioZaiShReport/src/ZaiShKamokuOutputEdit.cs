@@ -96,7 +96,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
         }
 
         /// <summary>
-        /// 項目の出力文字（金額は3桁区切りで右寄せ、空は空）
+        /// 項目の出力文字（金額は3桁区切りで右寄せ、日付は年月日、空は空）
         /// </summary>
         private static string KomokuText(object value)
         {
@@ -107,6 +107,10 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             if (value is decimal)
             {
                 return Strings.RSetFormat((decimal)value, "###,###,###,###,###", 19, false);
+            }
+            if (value is DateTime)
+            {
+                return ((DateTime)value).ToString("yyyy/MM/dd");
             }
             return Convert.ToString(value);
         }

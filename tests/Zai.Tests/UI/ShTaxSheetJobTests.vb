@@ -5,7 +5,7 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 
 ''' <summary>
 ''' The consumption-tax sheets of page 03 after a sale with 10% tax kept apart (4/10, 普通預金 131 to 売上高 511, 110,000
-''' and its tax 11,000, as 02-31 saves it): 03-31 (科目内訳明細書) prints the rate on the sale's line, its totals after each account's lines, and 03-32 (計算内訳表)
+''' and its tax 11,000, as 02-31 saves it): 03-31 (科目内訳明細書) prints the date and rate on the sale's line, its totals after each account's lines, and 03-32 (計算内訳表)
 ''' prints the sale in the totals of its 課税標準額 sheet; each for April typed, printed by F9.
 ''' </summary>
 <Collection("Database")>
@@ -42,6 +42,8 @@ Public Class ShTaxSheetJobTests
         ' 03-31: the sale's line (511) carries its rate.
         Dim line As String = Regex.Match(kamoku.Single(), " Text KamokuCode\((\d+)\): 511").Groups(1).Value
         Assert.Matches(New Regex(" ZeiritsuName\(" & line & "\): 10\.00%\r?$", RegexOptions.Multiline), kamoku.Single())
+        ' ... and its date without a time of day.
+        Assert.Matches(New Regex(" DenpyoDate\(" & line & "\): 2026/04/10\r?$", RegexOptions.Multiline), kamoku.Single())
         ' ... and each account's totals follow its lines: 511's at 10% hold the sale (not only the first account's, 131's).
         Dim total As String = Regex.Matches(kamoku.Single(), " Text KamokuCode\((\d+)\): 511").Cast(Of Match)().Last().Groups(1).Value
         Assert.Matches(New Regex(" ZeinukiKingakuGokei\(" & total & "\): +110,000\r?$", RegexOptions.Multiline), kamoku.Single())
