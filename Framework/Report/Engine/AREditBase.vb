@@ -137,6 +137,10 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
             ' 全角1文字の幅は文字の大きさ(pt)、1inch = 72pt
             Dim capacity As Integer = CInt(Math.Floor((ctrl.Width - marginLeft - marginRight) * 72.0! / fontSize))
             Dim text As String = If(ctrl.Text, String.Empty).Trim()
+            ' 空の項目はそのまま（値の DBNull を空文字に変えない）
+            If text.Length = 0 Then
+                Return
+            End If
             If text.Length > capacity Then
                 ctrl.ShrinkToFit = shrink
                 Return
