@@ -177,11 +177,12 @@ Public Class J02GtOutputJobTests
 
     ''' <summary>02-55: the April voucher's sides on 売上高 and on the assets total 資産 (lines whose sides follow the output style);
     ''' with an April materials purchase (材料仕入高 8,080 from 買掛金) the cost report follows on a page of its own, the one page
-    ''' whose header bears the cost report's title (the style's 製造原価報告書). The seed's 当期製造原価 adds into no total of the
-    ''' income statement, so the output finds the books out of balance: its balance-error dialog is answered OK, to print.</summary>
+    ''' whose header bears the cost report's title (the style's 製造原価報告書). 当期製造原価 adds into 売上原価 and so into the
+    ''' profit: the books balance (資産 = 負債純資産, 121,000) and no balance-error dialog shows.</summary>
     <Fact>
     Public Sub TwoPeriodTrialBalancePrintsAprilsDebitsAndCredits()
         Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
+        Dim balanceError As Boolean
         Using con As SqlConnection = Connection.Create("Pap05DB")
             con.Open()
             Try
@@ -192,6 +193,7 @@ Public Class J02GtOutputJobTests
                 result = Print("mnuGtNikiHikakuShisanhyoOutput", "ZaiGtNikiHikakuShisanhyoOutputEditControl", "uclFromOutputMonth uclToOutputMonth",
                                answer:=Function(f)
                                            If f.Name <> "frmZaiFw2BalanceError" Then Return False
+                                           balanceError = True
                                            DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
                                            Return True
                                        End Function)
@@ -201,9 +203,11 @@ Public Class J02GtOutputJobTests
         End Using
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
         Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
+        Assert.False(balanceError, "the balance-error dialog showed")
         Assert.Matches(New Regex("TextBox KamokuName: 売上高\r?\n.*TextBox ZengetsuZandaka: 0\r?\n.*TextBox Karikata: 0\r?\n.*TextBox Kashikata: 110,000\r?\n"), result.Text)
         Assert.Contains("前 期 同 月 残 高", result.Text)
-        Assert.Matches(New Regex("TextBox KamokuName: 資産\r?\n.*TextBox ZengetsuZandaka: 0\r?\n.*TextBox Karikata: 121,000\r?\n.*TextBox Kashikata: 0\r?\n"), result.Text)
+        Assert.Matches(New Regex("TextBox KamokuName: 資産\r?\n.*TextBox ZengetsuZandaka: 0\r?\n.*TextBox Karikata: 121,000\r?\n.*TextBox Kashikata: 0\r?\n.*TextBox Zandaka: 121,000\r?\n"), result.Text)
+        Assert.Matches(New Regex("TextBox KamokuName: 負債純資産\r?\n(?:.*\r?\n){3}.*TextBox Zandaka: 121,000\r?\n"), result.Text)
         Dim pages As String() = Regex.Split(result.Text, "=== Page ")
         Assert.Matches("txtKomonsakiName: サンプル商事株式会社\r?\n", pages.Single(Function(page) page.Contains("KamokuName: 売上高")))
         Assert.Contains("txtKomonsakiName: サンプル商事株式会社　製造原価報告書", pages.Single(Function(page) page.Contains("KamokuName: 材料仕入高")))
