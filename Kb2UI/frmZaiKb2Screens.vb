@@ -400,7 +400,7 @@ Public Class frmZaiKb2ZChart
 
 End Class
 
-''' <summary>三期月別図表: 選んだ種類の損益の行(名前、営業利益・経常利益は合計科目の要素識別ID で探す)の、月ごとの当期(指定月まで)・前期の発生と、その平均</summary>
+''' <summary>三期月別図表: 選んだ種類の損益の行(名前、営業利益・経常利益は合計科目の要素識別ID で探す。売上原価・製造原価・人件費・接待交際費は要素識別ID の科目の残高)の、月ごとの当期(指定月まで)・前期の発生と、その平均</summary>
 Public Class frmZaiKb2SankiTsukibetsu
     Inherits frmZaiKb2GraphBase
 
@@ -409,6 +409,12 @@ Public Class frmZaiKb2SankiTsukibetsu
 
     ''' <summary>損益の行を合計科目の要素識別IDで探す種類(06-52 と同じ): 営業利益・経常利益の行は顧問先の合計科目の表示名(営業損益・経常損益など)</summary>
     Private Shared ReadOnly KindYosoShikibetsuIDs As New Dictionary(Of Integer, String) From {{4, "EigyoSonneki"}, {5, "KeijoSoneki"}}
+
+    ''' <summary>
+    ''' 残高から探す種類(026 の経営内容調べ・建設業営業内容調べと同じ): 売上原価・製造原価・人件費は合計科目の要素識別ID、接待交際費は
+    ''' 勘定科目の範囲の要素識別ID(損益の行のない合計科目、範囲の科目の合計)
+    ''' </summary>
+    Private Shared ReadOnly KindZandakaYosoShikibetsuIDs As New Dictionary(Of Integer, String) From {{1, "UriageGenka"}, {7, "TokiSeizoGenka"}, {8, "Jinkenhi"}, {9, "RangeEigyoHanSettaiKosaihi"}}
 
     Friend cmbGraphKind As ComboBox
 
@@ -456,7 +462,7 @@ Public Class frmZaiKb2SankiTsukibetsu
         ' Rows: the amounts of the current period (up to the chosen month), of the period before and of the one before
         ' that (no two-period line holds it), then the ratios (%) of the current period to the one before and of that
         ' one to the period before it; the last column is the total, or the average when the output style says so.
-        Dim months As List(Of DataTable) = SonnekiMonths(1, 12, kessanShiwake)
+        Dim months As List(Of DataTable) = If(KindZandakaYosoShikibetsuIDs.ContainsKey(CInt(kind)), ZandakaMonths(KindZandakaYosoShikibetsuIDs(CInt(kind)), lineName, kessanShiwake), SonnekiMonths(1, 12, kessanShiwake))
         Dim average As Boolean = data.Style IsNot Nothing AndAlso data.Style.M_ZaiOutputStyle.Count > 0 AndAlso data.Style.M_ZaiOutputStyle(0).TsukibetsuShukeiKbn.Equals("1")
         Dim table As DataTable = d.Data.Tables(0)
         For Each source As String In {"TogetsuTokiKingaku", "TogetsuZenKingaku", Nothing}
@@ -481,6 +487,32 @@ Public Class frmZaiKb2SankiTsukibetsu
             table.Rows.Add(row)
         Next
     End Sub
+
+    ''' <summary>
+    ''' 要素識別IDの合計科目(なければその範囲の勘定科目)の当期・前期の残高(031)の、月ごとの発生(決算仕訳を含まなければ
+    ''' KessanNashi)の合計を、名前 name の損益の行(TogetsuTokiKingaku・TogetsuZenKingaku)として月ごとの表に。科目がなければ空
+    ''' </summary>
+    Private Function ZandakaMonths(ByVal yosoShikibetsuID As String, ByVal name As String, ByVal kessanShiwake As Boolean) As List(Of DataTable)
+        Dim gokei = New Jalnorex.Ixvorio.Zai.Fw.UI.ServiceGateway.ZaiFwGokeiKamokuLogicGW().GetGokeiKamokuDataByYosoShikibetsuID(Me.UserContext, yosoShikibetsuID)
+        Dim kamoku = If(gokei Is Nothing, New Jalnorex.Ixvorio.Zai.Fw.UI.ServiceGateway.ZaiFwKanjoKamokuLogicGW().GetKamokuDataByYosoShikibetsuID(Me.UserContext, yosoShikibetsuID), Nothing)
+        If gokei Is Nothing AndAlso kamoku Is Nothing Then Return New List(Of DataTable)()
+        Dim ids As List(Of Integer) = If(gokei IsNot Nothing, gokei.M_ZaiGokeiKamoku.Select(Function(g) g.GokeiNaibuID), kamoku.M_ZaiKanjoKamoku.Select(Function(k) k.KamokuNaibuID)).ToList()
+        Dim zandaka As New Jalnorex.Ixvorio.Zai.Fw2.UI.ServiceGateway.ZaiFw2ZandakaLogicGW()
+        Dim key As String = If(gokei IsNot Nothing, "GokeiNaibuID", "KamokuNaibuID")
+        Dim periods As List(Of DataRow)() = {1, 2}.Select(Function(kiKbn) If(gokei IsNot Nothing, DirectCast(zandaka.GetGokeiKamokuZandakaInfo(Me.UserContext, kiKbn).C_ZaiGokeiKamokuZandaka, DataTable),
+            zandaka.GetKamokuZandakaAndKoteihiInfo(Me.UserContext, kiKbn).C_ZaiKamokuZandakaAndKoteihi).Rows.Cast(Of DataRow)().Where(Function(r) ids.Contains(CInt(r(key)))).ToList()).ToArray()
+        Dim months As New List(Of DataTable)()
+        For m As Integer = 1 To 12
+            Dim column As String = "HasseiGaku" & m & If(kessanShiwake, "", "KessanNashi")
+            Dim month As New DataTable()
+            month.Columns.Add("KamokuName", GetType(String))
+            month.Columns.Add("TogetsuTokiKingaku", GetType(Decimal))
+            month.Columns.Add("TogetsuZenKingaku", GetType(Decimal))
+            month.Rows.Add(name, periods(0).Sum(Function(r) CDec(r(column))), periods(1).Sum(Function(r) CDec(r(column))))
+            months.Add(month)
+        Next
+        Return months
+    End Function
 
     Protected Overrides Sub Draw(ByVal data As ZaiKb2GraphBaseData)
         Dim d As ZaiKb2SankiTsukibetsuData = DirectCast(data, ZaiKb2SankiTsukibetsuData)

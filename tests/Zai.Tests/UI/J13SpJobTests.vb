@@ -41,8 +41,8 @@ Public Class J13SpJobTests
     End Sub
 
     ''' <summary>
-    ''' 13-62 科目体系変更: the family's second system (一般法人（消耗品費）, 19 accounts) chosen by its number in the list and
-    ''' F10 開始 answered Yes: the screen pressed open again shows it as the system in use, with 18 accounts in use (its
+    ''' 13-62 科目体系変更: the family's second system (一般法人（消耗品費）, 21 accounts) chosen by its number in the list and
+    ''' F10 開始 answered Yes: the screen pressed open again shows it as the system in use, with 20 accounts in use (its
     ''' manufacturing-cost account 811 is left unused: the client uses no manufacturing costs).
     ''' </summary>
     <Fact>
@@ -74,9 +74,9 @@ Public Class J13SpJobTests
             Db.Exec("UPDATE M_ZaiBasicInfo SET KamokuTaikeiNaibuID = 1, KamokuTaikeiSubID = 0, KamokuTaikeiName = N'一般法人' WHERE JimushoID = '0001' AND NaibuID = 1")
         End Try
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
-        Assert.Equal("一般法人（消耗品費） 19", chosen)
+        Assert.Equal("一般法人（消耗品費） 21", chosen)
         Assert.Contains(job.Messages, Function(m) m.Contains("処理が終了しました。"))
-        Assert.Equal("一般法人（消耗品費） 18", inUse)
+        Assert.Equal("一般法人（消耗品費） 20", inUse)
     End Sub
 
     ''' <summary>

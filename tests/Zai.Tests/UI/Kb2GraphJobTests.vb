@@ -96,6 +96,38 @@ Public Class Kb2GraphJobTests
         Assert.Matches("Kingaku06#10: +90,000", text)
     End Sub
 
+    ''' <summary>
+    ''' 三期月別図表 of a kind no line of the statements holds, found by element id as 026 reads it: 売上原価 (the total
+    ''' UriageGenka) with a purchase of May (仕入高 30,000), 人件費 (the total Jinkenhi) with a salary of June (給料手当 30,000):
+    ''' F9, F10, PDF and F9 print the kind's title and the month's figure in the current period's row (both printed empty).
+    ''' </summary>
+    <Theory>
+    <InlineData("売上原価", 6, 5, "Kingaku02#01: +30,000")>
+    <InlineData("人件費", 26, 6, "Kingaku03#01: +30,000")>
+    Public Sub SankiTsukibetsuPrintsTheKindsFoundByElement(kind As String, account As Integer, month As Integer, figure As String)
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiKb2GraphPrint" Then Return False
+                                    DirectCast(f.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                    BMenuJob.Press(f, 9)
+                                    Return False
+                                End Function)
+        Dim reports As String() = Nothing
+        Try
+            Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 8800983, 0, '0', @p0, @p1, 30000, 2, 30000, 30000)", New Date(2026, month, 20), account)
+            reports = Printed.Reports("ZaiKbSankiTsukibetsuOutputEdit", Sub() job.Run("mnuKb2SankiTsukibetsu", Sub(screen)
+                                                                                                                DirectCast(screen.Controls.Find("uclShiteiTsuki", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 9
+                                                                                                                DirectCast(screen.Controls.Find("cmbGraphKind", True).Single(), ComboBox).SelectedItem = kind
+                                                                                                                BMenuJob.Press(screen, 9)
+                                                                                                                BMenuJob.Press(screen, 10)
+                                                                                                            End Sub))
+        Finally
+            Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 8800983")
+        End Try
+        Dim text As String = Assert.Single(reports)
+        Assert.Contains("【" & kind & "】", text)
+        Assert.Matches(figure, text)
+    End Sub
+
     ''' <summary>The screen's charts</summary>
     Private Shared Function Charts(ByVal parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) If(c.GetType().Name = "ZaiKb2Chart", {c}, Charts(c)))

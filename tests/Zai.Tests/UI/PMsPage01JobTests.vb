@@ -343,7 +343,7 @@ Public Class PMsPage01JobTests
             Exec("DELETE FROM M_ZaiYosan WHERE JimushoID = '0001' AND NaibuID = 1")
         End Try
         Assert.Empty(job.Errors)
-        Assert.Equal("511,611,741,621,631,811", listed)
+        Assert.Equal("511,611,741,621,631,811,721,731", listed)
         Assert.Equal(12345D, CDec(stored))
     End Sub
 
@@ -439,7 +439,7 @@ Public Class PMsPage01JobTests
         job.Run("mnuMsNenkanYosanInput", Sub(screen) BMenuJob.Press(screen, 7))
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
         Assert.Equal("前期実績推定値", basis)
-        Assert.Equal({"科目コード,科目名,増減率,年間予算額", "511,売上高,110,0", "611,仕入高,100,0", "621,期首商品棚卸高,100,0", "631,期末商品棚卸高,100,0", "741,支払手数料,100,0", "811,材料仕入高,100,0"}, listed)
+        Assert.Equal({"科目コード,科目名,増減率,年間予算額", "511,売上高,110,0", "611,仕入高,100,0", "621,期首商品棚卸高,100,0", "631,期末商品棚卸高,100,0", "721,給料手当,100,0", "731,接待交際費,100,0", "741,支払手数料,100,0", "811,材料仕入高,100,0"}, listed)
         Assert.True(closed, "F10 left the quotation open")
     End Sub
 
