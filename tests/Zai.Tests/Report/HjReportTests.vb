@@ -102,14 +102,15 @@ Public Class HjReportTests
         Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuCode: 131\r?\n(?:\s*\[y=\s*\1 .*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox KamokuCode: 341\r?\n(?:\s*\[y=\s*\1 .*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox KamokuCode: 511\r?\n"), result.Text)
         Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] TextBox Kingaku: 121,000\r?\n(?:\s*\[y=\s*\1 .*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox Kingaku: 11,000\r?\n(?:\s*\[y=\s*\1 .*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox Kingaku: 110,000\r?\n"), result.Text)
 
-        ' 発生・残高 (6 across): the seeded accounts fill three pages, so page 4 holds the padding columns (no code, no name),
-        ' which print no balance, and 合計 at the right (x 13.3) with the day's 242,000.
+        ' 発生・残高 (6 across): the seeded accounts fill three pages and page 4's first two columns (811, 999), so the rest of
+        ' page 4 holds the padding columns (no code, no name, x 6 to 12), which print no balance, and 合計 at the right (x 13.3)
+        ' with the day's 242,000.
         result = J02GtOutputJobTests.Print("mnuHjHibetsuShukeiOutput", "ZaiHjHibetsuShukei2OutputEdit", "uclOutputMonth",
                                            Sub(screen) DirectCast(screen.Controls.Find("optSelectOutputType1", True).Single(), RadioButton).Checked = True)
         Dim lastPage As String = result.Text.Substring(result.Text.LastIndexOf("=== Page 4 / 4"))
         Assert.Matches(New Regex("x=13\.\d+ [^\]]*\] TextBox KamokuName: 合　+計\r?$", RegexOptions.Multiline), lastPage)
         Assert.Matches(New Regex("x=13\.\d+ [^\]]*\] TextBox Hassei: 242,000\r?$", RegexOptions.Multiline), lastPage)
-        Assert.DoesNotMatch(New Regex("x=\s*(\d|1[0-2])\.\d+ [^\]]*\] TextBox Zandaka: 0\r?$", RegexOptions.Multiline), lastPage)
+        Assert.DoesNotMatch(New Regex("x=\s*([6-9]|1[0-2])\.\d+ [^\]]*\] TextBox Zandaka: 0\r?$", RegexOptions.Multiline), lastPage)
     End Sub
 
 End Class
