@@ -53,9 +53,10 @@ INSERT INTO M_ZaiKanjoKamoku (JimushoID, NaibuID, KamokuNaibuID, ShiyoKbn, Kamok
 -- two more selling and administrative expenses as 支払手数料, which 06-57 三期月別図表 shows as its kinds 人件費 and 接待交際費 as
 -- 026 reads them (the total Jinkenhi, ZaiKbKeieiNaiyoShirabeOutputCreateLogic.2.vb; the accounts of RangeEigyoHanSettaiKosaihi,
 -- ZaiKbKensetsuEigyoNaiyoShirabeOutputCreateLogic.3.vb): 給料手当 under the salaries' range RangeKyuyohi ('521', below) into the
--- total 人件費, without consumption tax; 接待交際費 under its range's '522' into 販売費及び一般管理費, a taxable purchase as 741
-INSERT INTO M_ZaiKanjoKamoku (JimushoID, NaibuID, KamokuNaibuID, ShiyoKbn, KamokuCode, KamokuCodeChar, KamokuName, HyojiName, Furigana, KubunHenkoKbn, YosoKbn, KariKashiKbn, BSPLKbn, TotalHyoKbn, TotalGyoKbn, TotalLevelKbn, TotalSeifuKbn, ShukeisakiNaibuID, BumonShiyoKbn, ProjectShiyoKbn, KazeiKbn, ZeirituKbn, ZeiritsuHenkoKbn, InputKbn, SeikyuKbn, GokeiTenkiKbn, HojoShiyoKbn, SpaceHojoShiyoKbn, HojoNameTenkiKbn, HojoMeisaiOutputKbn, GuideDispKbn, ShuyoChangeKbn, LastUpdateUserID, LastUpdateTime, TokureiName) VALUES (N'0001', 1, 26, N'1', 721, N'721', N'給料手当', N'給料手当', N'', 0, N'521', N'0', N'P', N'0', 0, 0, N'0', 36, 0, 0, 0, N'0', N'0', N'0', N'1', 0, 0, 0, 0, 0, N'1', 0, N'zai01', N'2026-04-01', N'');
-INSERT INTO M_ZaiKanjoKamoku (JimushoID, NaibuID, KamokuNaibuID, ShiyoKbn, KamokuCode, KamokuCodeChar, KamokuName, HyojiName, Furigana, KubunHenkoKbn, YosoKbn, KariKashiKbn, BSPLKbn, TotalHyoKbn, TotalGyoKbn, TotalLevelKbn, TotalSeifuKbn, ShukeisakiNaibuID, BumonShiyoKbn, ProjectShiyoKbn, KazeiKbn, ZeirituKbn, ZeiritsuHenkoKbn, InputKbn, SeikyuKbn, GokeiTenkiKbn, HojoShiyoKbn, SpaceHojoShiyoKbn, HojoNameTenkiKbn, HojoMeisaiOutputKbn, GuideDispKbn, ShuyoChangeKbn, LastUpdateUserID, LastUpdateTime, TokureiName) VALUES (N'0001', 1, 27, N'1', 731, N'731', N'接待交際費', N'接待交際費', N'', 0, N'522', N'0', N'P', N'0', 0, 0, N'0', 24, 0, 0, 40, N'5', N'0', N'1', N'1', 0, 0, 0, 0, 0, N'1', 0, N'zai01', N'2026-04-01', N'');
+-- total 人件費, without consumption tax; 接待交際費 under its range's '522' into 販売費及び一般管理費, a taxable purchase as 741; their ids
+-- 37 and 38, which no total holds (046's trial balances find the line of the total 純資産 by its id 26 alone, MakeKurikoshiRiekiJoyokin)
+INSERT INTO M_ZaiKanjoKamoku (JimushoID, NaibuID, KamokuNaibuID, ShiyoKbn, KamokuCode, KamokuCodeChar, KamokuName, HyojiName, Furigana, KubunHenkoKbn, YosoKbn, KariKashiKbn, BSPLKbn, TotalHyoKbn, TotalGyoKbn, TotalLevelKbn, TotalSeifuKbn, ShukeisakiNaibuID, BumonShiyoKbn, ProjectShiyoKbn, KazeiKbn, ZeirituKbn, ZeiritsuHenkoKbn, InputKbn, SeikyuKbn, GokeiTenkiKbn, HojoShiyoKbn, SpaceHojoShiyoKbn, HojoNameTenkiKbn, HojoMeisaiOutputKbn, GuideDispKbn, ShuyoChangeKbn, LastUpdateUserID, LastUpdateTime, TokureiName) VALUES (N'0001', 1, 37, N'1', 721, N'721', N'給料手当', N'給料手当', N'', 0, N'521', N'0', N'P', N'0', 0, 0, N'0', 36, 0, 0, 0, N'0', N'0', N'0', N'1', 0, 0, 0, 0, 0, N'1', 0, N'zai01', N'2026-04-01', N'');
+INSERT INTO M_ZaiKanjoKamoku (JimushoID, NaibuID, KamokuNaibuID, ShiyoKbn, KamokuCode, KamokuCodeChar, KamokuName, HyojiName, Furigana, KubunHenkoKbn, YosoKbn, KariKashiKbn, BSPLKbn, TotalHyoKbn, TotalGyoKbn, TotalLevelKbn, TotalSeifuKbn, ShukeisakiNaibuID, BumonShiyoKbn, ProjectShiyoKbn, KazeiKbn, ZeirituKbn, ZeiritsuHenkoKbn, InputKbn, SeikyuKbn, GokeiTenkiKbn, HojoShiyoKbn, SpaceHojoShiyoKbn, HojoNameTenkiKbn, HojoMeisaiOutputKbn, GuideDispKbn, ShuyoChangeKbn, LastUpdateUserID, LastUpdateTime, TokureiName) VALUES (N'0001', 1, 38, N'1', 731, N'731', N'接待交際費', N'接待交際費', N'', 0, N'522', N'0', N'P', N'0', 0, 0, N'0', 24, 0, 0, 40, N'5', N'0', N'1', N'1', 0, 0, 0, 0, 0, N'1', 0, N'zai01', N'2026-04-01', N'');
 
 -- tax categories (the codes of the consumption-tax logic: 0 outside tax, 10 taxable sales, 40 taxable purchases,
 -- 34 non-taxable sales; KariKashiKbn the side they stand on) and rates; sales, purchases and fees carry their category at 10%
@@ -723,7 +724,8 @@ INSERT INTO M_ZaiInputSettei (JimushoID, NaibuID, TanitsuKariZeiritsuKbnInputSet
 
 -- The cash-flow statement the CF account re-quote (08-43, ZaiCf*Dac.InsertInfoFromGenpon) copies for the account system 1, and
 -- the client's copy of it: operating receipts and payments quoted from the seeded accounts (sales' credits, the debits of
--- purchases, 611 and the materials' 811 (25) alike, and of fees, the changes of receivables, payables and the tax accounts),
+-- purchases, 611 and the materials' 811 (25) alike, and of fees, 741 and the other expenses 721 and 731 (37, 38) alike, the
+-- changes of receivables, payables and the tax accounts),
 -- the investing and financing sections, and the cash and deposits' opening balance, totalled into the change and the closing
 -- balance (kinds: 0 detail, 1 subtotal, 2 heading, 3 quoted total, 4 total; analysis kinds 1-3 sections, 4 change, 5 opening,
 -- 6 closing; ZaiCfCalcLogic, ZaiCfBunsekiHyoXls...). The codes four digits as 08-41 writes them (048 frmZaiCfKamokuInput
@@ -748,6 +750,8 @@ INSERT INTO M_ZaiCFKamokuInyoSetteiGenpon (JimushoID, KamokuTaikeiID, CFKamokuNa
 INSERT INTO M_ZaiCFKamokuInyoSetteiGenpon (JimushoID, KamokuTaikeiID, CFKamokuNaibuID, Renban, ShikibetsuKamokuKbn, ChoseiInputKbn, ShikibetsuKamokuNaibuID, KagenKbn, InyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'1', 3, 3, N'1', NULL, 10, N'1', N'0', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiCFKamokuInyoSetteiGenpon (JimushoID, KamokuTaikeiID, CFKamokuNaibuID, Renban, ShikibetsuKamokuKbn, ChoseiInputKbn, ShikibetsuKamokuNaibuID, KagenKbn, InyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'1', 3, 4, N'1', NULL, 25, N'1', N'1', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiCFKamokuInyoSetteiGenpon (JimushoID, KamokuTaikeiID, CFKamokuNaibuID, Renban, ShikibetsuKamokuKbn, ChoseiInputKbn, ShikibetsuKamokuNaibuID, KagenKbn, InyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'1', 4, 1, N'1', NULL, 7, N'1', N'1', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiCFKamokuInyoSetteiGenpon (JimushoID, KamokuTaikeiID, CFKamokuNaibuID, Renban, ShikibetsuKamokuKbn, ChoseiInputKbn, ShikibetsuKamokuNaibuID, KagenKbn, InyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'1', 4, 2, N'1', NULL, 37, N'1', N'1', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiCFKamokuInyoSetteiGenpon (JimushoID, KamokuTaikeiID, CFKamokuNaibuID, Renban, ShikibetsuKamokuKbn, ChoseiInputKbn, ShikibetsuKamokuNaibuID, KagenKbn, InyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'1', 4, 3, N'1', NULL, 38, N'1', N'1', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiCFKamokuInyoSetteiGenpon (JimushoID, KamokuTaikeiID, CFKamokuNaibuID, Renban, ShikibetsuKamokuKbn, ChoseiInputKbn, ShikibetsuKamokuNaibuID, KagenKbn, InyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'1', 11, 1, N'1', NULL, 1, N'0', N'3', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiCFKamokuInyoSetteiGenpon (JimushoID, KamokuTaikeiID, CFKamokuNaibuID, Renban, ShikibetsuKamokuKbn, ChoseiInputKbn, ShikibetsuKamokuNaibuID, KagenKbn, InyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'1', 11, 2, N'1', NULL, 2, N'0', N'3', N'zai01', N'2026-04-01');
 -- The adjustment kind 01's one adjustment account, an amount the user enters (kind 1: 08-32).
@@ -772,6 +776,8 @@ INSERT INTO M_ZaiCFKamokuInyoSettei (JimushoID, NaibuID, CFKamokuNaibuID, Renban
 INSERT INTO M_ZaiCFKamokuInyoSettei (JimushoID, NaibuID, CFKamokuNaibuID, Renban, ShikibetsuKamokuKbn, ShikibetsuKamokuNaibuID, KagenKbn, InyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 3, 3, N'1', 10, N'1', N'0', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiCFKamokuInyoSettei (JimushoID, NaibuID, CFKamokuNaibuID, Renban, ShikibetsuKamokuKbn, ShikibetsuKamokuNaibuID, KagenKbn, InyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 3, 4, N'1', 25, N'1', N'1', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiCFKamokuInyoSettei (JimushoID, NaibuID, CFKamokuNaibuID, Renban, ShikibetsuKamokuKbn, ShikibetsuKamokuNaibuID, KagenKbn, InyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 4, 1, N'1', 7, N'1', N'1', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiCFKamokuInyoSettei (JimushoID, NaibuID, CFKamokuNaibuID, Renban, ShikibetsuKamokuKbn, ShikibetsuKamokuNaibuID, KagenKbn, InyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 4, 2, N'1', 37, N'1', N'1', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiCFKamokuInyoSettei (JimushoID, NaibuID, CFKamokuNaibuID, Renban, ShikibetsuKamokuKbn, ShikibetsuKamokuNaibuID, KagenKbn, InyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 4, 3, N'1', 38, N'1', N'1', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiCFKamokuInyoSettei (JimushoID, NaibuID, CFKamokuNaibuID, Renban, ShikibetsuKamokuKbn, ShikibetsuKamokuNaibuID, KagenKbn, InyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 11, 1, N'1', 1, N'0', N'3', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiCFKamokuInyoSettei (JimushoID, NaibuID, CFKamokuNaibuID, Renban, ShikibetsuKamokuKbn, ShikibetsuKamokuNaibuID, KagenKbn, InyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 11, 2, N'1', 2, N'0', N'3', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiCFChoseiKamoku (JimushoID, NaibuID, ChoseiInputKbn, ChoseiKamokuNaibuID, DisplayOrder, ChoseiKamokuCode, ChoseiKamokuName, ChoseiKamokuKbn, DeleteKahiKbn, Biko, Kingaku, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'01', 1, 1, N'10', N'その他の調整', N'1', 1, N'', 0, N'zai01', N'2026-04-01');
@@ -1661,33 +1667,34 @@ UPDATE M_ZaiChohyoInyoKamoku SET GyoRenban = CASE GyoRenban WHEN 511 THEN 6 WHEN
 -- 月次損益計算表; its table 1 the sales statement): the form's lines are fixed slots (075
 -- ZaiKbRengetsuSonnekihyoEigyoOutputEdit names the accounts of lines 1-6, 8-14 and 17-45; the logic marks lines 1-7 as
 -- sales, 026 GetCheck), so each profit-and-loss account stands in the first slot of its kind: 売上高 line 1, the cost
--- accounts 期首商品棚卸高, 仕入高, 期末商品棚卸高 lines 8-10, 支払手数料 line 17; and the totals in the slots after each
--- group that the form leaves unnamed (no name printed for lines 7, 15, 16, 47, 48-53; GetCheck reads 7, 16, 48, 49, 51 and
+-- accounts 期首商品棚卸高, 仕入高, 期末商品棚卸高 lines 8-10, 支払手数料 line 17, 給料手当 and 接待交際費 18 and 19; and the
+-- totals in the slots after each group that the form leaves unnamed (no name printed for lines 7, 15, 16, 47, 48-53;
+-- GetCheck reads 7, 16, 48, 49, 51 and
 -- 53 as the lines where more is better, 46 prints an account's code): 純売上 line 7, 売上原価 15, 売上総利益 16,
 -- 販売費及び一般管理費 47, 営業損益 48 (the line the logic adds its budget and evaluation rows to), 経常損益 51, 当期純損益 53.
 -- Each line quotes its account or total by id (L.Kbn '0' an account, '1' a total), as 621 and 631 are seeded further down.
 INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT N'0001', 1, 13, 1, L.Renban, 0, N'0', N'P', N'0', N'0', N'0', N'0', N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01'
   FROM (SELECT 1 AS Renban UNION ALL SELECT 7 UNION ALL SELECT 8 UNION ALL SELECT 9 UNION ALL SELECT 10 UNION ALL SELECT 15 UNION ALL SELECT 16
-        UNION ALL SELECT 17 UNION ALL SELECT 47 UNION ALL SELECT 48 UNION ALL SELECT 51 UNION ALL SELECT 53) AS L;
+        UNION ALL SELECT 17 UNION ALL SELECT 18 UNION ALL SELECT 19 UNION ALL SELECT 47 UNION ALL SELECT 48 UNION ALL SELECT 51 UNION ALL SELECT 53) AS L;
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT N'0001', 1, 13, 1, L.Renban, N'1', L.Kbn, L.ID, L.Code, CAST(L.Code AS nvarchar(20)), 1, N'zai01', N'2026-04-01'
   FROM (SELECT 1 AS Renban, N'0' AS Kbn, 5 AS ID, 511 AS Code UNION ALL SELECT 7, N'1', 13, 13 UNION ALL SELECT 8, N'0', 22, 621
         UNION ALL SELECT 9, N'0', 6, 611 UNION ALL SELECT 10, N'0', 23, 631 UNION ALL SELECT 15, N'1', 23, 23 UNION ALL SELECT 16, N'1', 25, 25
-        UNION ALL SELECT 17, N'0', 7, 741 UNION ALL SELECT 47, N'1', 24, 24 UNION ALL SELECT 48, N'1', 27, 27 UNION ALL SELECT 51, N'1', 28, 28
+        UNION ALL SELECT 17, N'0', 7, 741 UNION ALL SELECT 18, N'0', 37, 721 UNION ALL SELECT 19, N'0', 38, 731 UNION ALL SELECT 47, N'1', 24, 24 UNION ALL SELECT 48, N'1', 27, 27 UNION ALL SELECT 51, N'1', 28, 28
         UNION ALL SELECT 53, N'1', 29, 29) AS L;
 -- the lines of the five-period summary B/S and P/L (report number 11, 026 ZaiKbYoyakuGokiBSPLOutputCreateLogic, 06-41's
 -- 要約5期B/S及びP/L; its table 1, lines 1-48 each printed with its name, 075 ZaiKbYoyakuGokiBSPLOutputEdit): the lines of the
 -- trial balance (report 5) in their order, numbered from 1 as the form's 48 lines are: each seeded account but 999 in code
 -- order, 資産 after the assets, 負債, 純資産 and 負債純資産 after the liabilities, 売上総利益 after the cost accounts, 営業損益
--- after 支払手数料, then 材料仕入高, 経常損益 and 当期純損益; each quotes its account or total by id (L.Kbn '0' an account,
--- '1' a total), as 141, 211, 621, 631 and 811 are seeded further down
+-- after 給料手当, 接待交際費 and 支払手数料, then 材料仕入高, 経常損益 and 当期純損益; each quotes its account or total by id
+-- (L.Kbn '0' an account, '1' a total), as 141, 211, 621, 631 and 811 are seeded further down
 INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT N'0001', 1, 11, 1, L.Renban, 0, N'0', N'P', N'0', N'0', N'0', N'0', N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01'
   FROM (SELECT 1 AS Renban UNION ALL SELECT 2 UNION ALL SELECT 3 UNION ALL SELECT 4 UNION ALL SELECT 5 UNION ALL SELECT 6 UNION ALL SELECT 7
         UNION ALL SELECT 8 UNION ALL SELECT 9 UNION ALL SELECT 10 UNION ALL SELECT 11 UNION ALL SELECT 12 UNION ALL SELECT 13 UNION ALL SELECT 14
         UNION ALL SELECT 15 UNION ALL SELECT 16 UNION ALL SELECT 17 UNION ALL SELECT 18 UNION ALL SELECT 19 UNION ALL SELECT 20 UNION ALL SELECT 21
-        UNION ALL SELECT 22 UNION ALL SELECT 23 UNION ALL SELECT 24 UNION ALL SELECT 25) AS L;
+        UNION ALL SELECT 22 UNION ALL SELECT 23 UNION ALL SELECT 24 UNION ALL SELECT 25 UNION ALL SELECT 26 UNION ALL SELECT 27) AS L;
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT N'0001', 1, 11, 1, L.Renban, N'1', L.Kbn, L.ID, L.Code, CAST(L.Code AS nvarchar(20)), 1, N'zai01', N'2026-04-01'
   FROM (SELECT 1 AS Renban, N'0' AS Kbn, 1 AS ID, 111 AS Code UNION ALL SELECT 2, N'0', 2, 131 UNION ALL SELECT 3, N'0', 3, 135
@@ -1695,8 +1702,8 @@ SELECT N'0001', 1, 11, 1, L.Renban, N'1', L.Kbn, L.ID, L.Code, CAST(L.Code AS nv
         UNION ALL SELECT 8, N'0', 24, 211 UNION ALL SELECT 9, N'1', 12, 12 UNION ALL SELECT 10, N'0', 4, 311 UNION ALL SELECT 11, N'0', 11, 341
         UNION ALL SELECT 12, N'0', 13, 351 UNION ALL SELECT 13, N'1', 18, 18 UNION ALL SELECT 14, N'1', 26, 26 UNION ALL SELECT 15, N'1', 19, 19
         UNION ALL SELECT 16, N'0', 5, 511 UNION ALL SELECT 17, N'0', 6, 611 UNION ALL SELECT 18, N'0', 22, 621 UNION ALL SELECT 19, N'0', 23, 631
-        UNION ALL SELECT 20, N'1', 25, 25 UNION ALL SELECT 21, N'0', 7, 741 UNION ALL SELECT 22, N'1', 27, 27 UNION ALL SELECT 23, N'0', 25, 811
-        UNION ALL SELECT 24, N'1', 28, 28 UNION ALL SELECT 25, N'1', 29, 29) AS L;
+        UNION ALL SELECT 20, N'1', 25, 25 UNION ALL SELECT 21, N'0', 37, 721 UNION ALL SELECT 22, N'0', 38, 731 UNION ALL SELECT 23, N'0', 7, 741
+        UNION ALL SELECT 24, N'1', 27, 27 UNION ALL SELECT 25, N'0', 25, 811 UNION ALL SELECT 26, N'1', 28, 28 UNION ALL SELECT 27, N'1', 29, 29) AS L;
 -- the client's ten confirmation marks, unnamed: a new client has them (the mark screen, 003 frmZaiMsKakuninMarkInput
 -- GetData, names the rows it loaded; the journal screens' mark list skips the unnamed ones)
 INSERT INTO M_ZaiKakuninMark (JimushoID, NaibuID, KakuninMarkName, KakuninMarkNaibuID, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'', 1, N'zai01', N'2026-04-01');

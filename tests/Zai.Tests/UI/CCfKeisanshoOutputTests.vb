@@ -50,8 +50,9 @@ Public Class CCfKeisanshoOutputTests
         Return written
     End Function
 
-    ''' <summary>08-51 after 08-31 took in the April vouchers 普通預金 / 売上高 110,000 and 材料仕入高 / 普通預金 10,000: 811's debit
-    ''' under 仕入支出 as 611's would be, and the operating cash flow (the subtotal's name in column D) the sale less it.</summary>
+    ''' <summary>08-51 after 08-31 took in the April vouchers 普通預金 / 売上高 110,000, 材料仕入高 / 普通預金 10,000 and 給料手当 /
+    ''' 普通預金 25,000: 811's debit under 仕入支出 as 611's would be, 721's under その他の営業支出 as 741's, and the operating cash
+    ''' flow (the subtotal's name in column D) the sale less both.</summary>
     <Fact>
     Public Sub StatementCountsTheVouchersInTheOperatingCashFlow()
         Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
@@ -59,13 +60,14 @@ Public Class CCfKeisanshoOutputTests
         Dim before = Directory.GetFiles(dir)
         Dim job As New BMenuJob(Function(f) False)
         Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 99851, 0, '0', @p0, 25, 10000, 2, 10000, 10000)", New Date(2026, 4, 10))
+        Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 99853, 0, '0', @p0, (SELECT KamokuNaibuID FROM M_ZaiKanjoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuCode = 721), 25000, 2, 25000, 25000)", New Date(2026, 4, 25))
         Try
             CCfPeriodReportsTests.AfterPeriod(Sub() job.Run("mnuCfKeisanshoOutput", Sub(frm)
                                                                                       DirectCast(frm.Controls.Find("optExcel", True)(0), RadioButton).Checked = True
                                                                                       BMenuJob.Press(frm, 9)
                                                                                   End Sub))
         Finally
-            Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99851")
+            Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (99851, 99853)")
         End Try
         Assert.Empty(job.Errors)
         Dim book As String = Directory.GetFiles(dir, "ZaiCfKeisanshoOutputEdit-*.xlsx").Except(before).SingleOrDefault()
@@ -73,7 +75,7 @@ Public Class CCfKeisanshoOutputTests
         Using xls As New ExcelCreator.XlsCreator()
             xls.ReadBook(book)
             Dim amount = Function(column As String, name As String) Convert.ToDecimal(xls.Cell("H" & Enumerable.Range(6, 20).First(Function(r) Convert.ToString(xls.Cell(column & r).Value) = name)).Value)
-            Assert.Equal("110000|-10000|100000", amount("E", "営業収入") & "|" & amount("E", "仕入支出") & "|" & amount("D", "営業活動によるキャッシュ・フロー"))
+            Assert.Equal("110000|-10000|-25000|75000", amount("E", "営業収入") & "|" & amount("E", "仕入支出") & "|" & amount("E", "その他の営業支出") & "|" & amount("D", "営業活動によるキャッシュ・フロー"))
         End Using
     End Sub
 

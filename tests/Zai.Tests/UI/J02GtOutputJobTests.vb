@@ -243,12 +243,15 @@ Public Class J02GtOutputJobTests
     End Sub
 
     ''' <summary>02-55, 02-60 and 02-62 with an April purchase besides the sale (仕入高 22,000 from 普通預金): the income
-    ''' statement prints 仕入高 on its one line, not again in the cost report after it (report 1's table 5).</summary>
+    ''' statement prints 仕入高 on its one line, not again in the cost report after it (report 1's table 5). With an April
+    ''' salary too (給料手当 25,000 from 普通預金), 02-54 and 02-55 as the others print its line with its 25,000 and no
+    ''' negative figure (the trial balances fold 当期純損益's movements into the line whose id is 純資産's).</summary>
     <Theory>
+    <InlineData("mnuGtShisanhyoOutput", "ZaiGtHokokushikiShisanhyoOutputEditControl", "uclFromOutputMonthID uclToOutputMonthID")>
     <InlineData("mnuGtNikiHikakuShisanhyoOutput", "ZaiGtNikiHikakuShisanhyoOutputEditControl")>
     <InlineData("mnuGtRengetsuSonnekiOutput", "ZaiGtRengetsuSonnekiOutputEditControl")>
     <InlineData("mnuGtNikiHikakuSonnekiOutput", "ZaiGtNikiHikakuSonnekiOutputEditControl")>
-    Public Sub StatementsPrintAPurchaseOnItsOneLine(menuID As String, reportClass As String)
+    Public Sub StatementsPrintAPurchaseOnItsOneLine(menuID As String, reportClass As String, Optional months As String = "uclFromOutputMonth uclToOutputMonth")
         Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
         Using con As SqlConnection = Connection.Create("Pap05DB")
             con.Open()
@@ -257,15 +260,23 @@ Public Class J02GtOutputJobTests
                           "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
                           "VALUES ('0001', 1, @p0, 0, '0', 902, @p1, 6, 0, 22000, 22000, 0, 0, '0', '0', 0, '2', 2, 0, 22000, 22000, 0, 0, '0', '0', 0, '2', 22000, N'J02仕入', 0, 1)",
                      SerialNumber + 1, New Date(2026, 4, 12))
-                result = Print(menuID, reportClass, "uclFromOutputMonth uclToOutputMonth")
+                Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
+                          "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
+                          "VALUES ('0001', 1, @p0, 0, '0', 905, @p1, (SELECT KamokuNaibuID FROM M_ZaiKanjoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuCode = 721), 0, 25000, 25000, 0, 0, '0', '0', 0, '2', 2, 0, 25000, 25000, 0, 0, '0', '0', 0, '2', 25000, N'J02給料', 0, 1)",
+                     SerialNumber + 4, New Date(2026, 4, 25))
+                result = Print(menuID, reportClass, months)
             Finally
-                Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber + 1)
+                Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (@p0, @p1)", SerialNumber + 1, SerialNumber + 4)
             End Try
         End Using
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
         Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
         Assert.Contains("22,000", result.Text)
         Assert.Equal(1, Regex.Matches(result.Text, " KamokuName: 仕入高\r?$", RegexOptions.Multiline).Count)
+        ' The salary's line: the items printed after its name up to the next line's name.
+        Dim salary As String = Regex.Match(result.Text, " KamokuName: 給料手当\r?\n((?:(?!.* KamokuName: ).*\r?\n)*)").Groups(1).Value
+        Assert.Matches("\w+: 25,000\r?\n", salary)
+        Assert.DoesNotMatch("[△-][\d,]+\r?\n", salary)
     End Sub
 
     ''' <summary>02-54 to 02-62 with an April closing stock besides the sale (商品 11,000 from 期末商品棚卸高, accounts seeded after

@@ -256,12 +256,13 @@ Public Class J06KbJobTests
     ''' <summary>
     ''' 06-41 with 月次損益計算表 ticked on 出力様式 (F6, the list's ninth check box, 閉じる): April typed, PDF chosen, F9 prints
     ''' it after the cover with the typed sale (110 thousand yen) on its 売上高 line in April's column (its lines are report
-    ''' 13's), and its profit rows: 売上総利益 (line 16), 営業損益 (48) and 当期純損益 (53), each 110. The output style is put
-    ''' back after.
+    ''' 13's), an April salary (25) on its 給料手当 line (18), and its profit rows: 売上総利益 (line 16) 110, 営業損益 (48) and
+    ''' 当期純損益 (53) 85. The output style and the salary are put back after.
     ''' </summary>
     <Fact>
     Public Sub MonthlyIncomeStatementTickedOnTheStyleIsPrinted()
         Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
+        Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 99647, 0, '0', @p0, (SELECT KamokuNaibuID FROM M_ZaiKanjoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuCode = 721), 25000, 2, 25000, 25000)", New Date(2026, 4, 25))
         Try
             result = J02GtOutputJobTests.Print("mnuKbKeieiBunsekiOutput", "ZaiKbKeieiBunsekiOutputEdit", "uclFromOutputMonth uclToOutputMonth",
                                                Sub(screen) BMenuJob.Press(screen, 6),
@@ -273,26 +274,31 @@ Public Class J06KbJobTests
                                                End Function)
         Finally
             PMsPage01JobTests.Exec("UPDATE M_ZaiOutputStyle SET KbRengetsuSonnekiOutputKbn = NULL WHERE JimushoID = '0001' AND NaibuID = 1")
+            Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99647")
         End Try
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
         Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
         Assert.Contains("Form ZaiKbRengetsuSonnekihyoEigyo", result.Text)
         Assert.Matches("KamokuName\(1\):\s+売上高", result.Text)
         Assert.Matches("Kingaku1\(1\):\s+110", result.Text)
+        Assert.Matches("KamokuName\(18\):\s+給料手当", result.Text)
+        Assert.Matches("Kingaku1\(18\):\s+25\r?\n", result.Text)
         Assert.Matches("Kingaku1\(16\):\s+110", result.Text)
-        Assert.Matches("Kingaku1\(48\):\s+110", result.Text)
-        Assert.Matches("Kingaku1\(53\):\s+110", result.Text)
+        Assert.Matches("Kingaku1\(48\):\s+85", result.Text)
+        Assert.Matches("Kingaku1\(53\):\s+85", result.Text)
     End Sub
 
     ''' <summary>
     ''' 06-41 with 要約5期B/S及びP/L ticked on 出力様式 (F6, the list's eighth check box, 閉じる): April typed, PDF chosen, F9
     ''' prints it after the cover with the typed sale (110 thousand yen) on its 売上高 line in the current period's column (its
-    ''' lines are report 11's, the trial balance's in its order): the balance sheet's 資産 (line 9, 121 with the tax) and the
-    ''' income statement's 当期純損益 (25, 110) too. The output style is put back after.
+    ''' lines are report 11's, the trial balance's in its order): the balance sheet's 資産 (line 9, 96: 121 with the tax less an
+    ''' April salary), the salary (25) on its 給料手当 line (21) and the income statement's 当期純損益 (27, 85) too. The output
+    ''' style and the salary are put back after.
     ''' </summary>
     <Fact>
     Public Sub FivePeriodSummaryTickedOnTheStyleIsPrinted()
         Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
+        Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 99647, 0, '0', @p0, (SELECT KamokuNaibuID FROM M_ZaiKanjoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuCode = 721), 25000, 2, 25000, 25000)", New Date(2026, 4, 25))
         Try
             result = J02GtOutputJobTests.Print("mnuKbKeieiBunsekiOutput", "ZaiKbKeieiBunsekiOutputEdit", "uclFromOutputMonth uclToOutputMonth",
                                                Sub(screen) BMenuJob.Press(screen, 6),
@@ -304,6 +310,7 @@ Public Class J06KbJobTests
                                                End Function)
         Finally
             PMsPage01JobTests.Exec("UPDATE M_ZaiOutputStyle SET KbYoyaku5kiOutputKbn = NULL WHERE JimushoID = '0001' AND NaibuID = 1")
+            Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99647")
         End Try
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
         Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
@@ -311,9 +318,11 @@ Public Class J06KbJobTests
         Assert.Matches("KamokuName\(16\):\s+売上高", result.Text)
         Assert.Matches("Kingaku5\(16\):\s+110", result.Text)
         Assert.Matches("KamokuName\(9\):\s+資産", result.Text)
-        Assert.Matches("Kingaku5\(9\):\s+121", result.Text)
-        Assert.Matches("KamokuName\(25\):\s+当期純損益", result.Text)
-        Assert.Matches("Kingaku5\(25\):\s+110", result.Text)
+        Assert.Matches("Kingaku5\(9\):\s+96", result.Text)
+        Assert.Matches("KamokuName\(21\):\s+給料手当", result.Text)
+        Assert.Matches("Kingaku5\(21\):\s+25\r?\n", result.Text)
+        Assert.Matches("KamokuName\(27\):\s+当期純損益", result.Text)
+        Assert.Matches("Kingaku5\(27\):\s+85", result.Text)
     End Sub
 
     ''' <summary>

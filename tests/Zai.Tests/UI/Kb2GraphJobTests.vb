@@ -118,7 +118,7 @@ Public Class Kb2GraphJobTests
     ''' </summary>
     <Theory>
     <InlineData("売上原価", 6, 5, "Kingaku02#01: +30,000")>
-    <InlineData("人件費", 26, 6, "Kingaku03#01: +30,000")>
+    <InlineData("人件費", 37, 6, "Kingaku03#01: +30,000")>
     Public Sub SankiTsukibetsuPrintsTheKindsFoundByElement(kind As String, account As Integer, month As Integer, figure As String)
         Dim job As New BMenuJob(Function(f)
                                     If f.Name <> "frmZaiKb2GraphPrint" Then Return False
