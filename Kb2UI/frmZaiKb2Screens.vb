@@ -77,7 +77,10 @@ Public Class frmZaiKb2HikakuSonnekiBunkiten
                      {"TogetsuHassei", "TogetsuTokiKingaku"}, {"TogetsuHasseiUriageHi", "TogetsuTokiKoseihi"},
                      {"TogetsuRuikei", "RuikeiTokiKingaku"}, {"TogetsuRuikeiUriageHi", "RuikeiTokiKoseihi"},
                      {"ZenkihiHassei", "TogetsuZogen"}, {"ZenkihiHasseiNobiRitsu", "TogetsuHiritsu"},
-                     {"ZenkihiRuikei", "RuikeiZogen"}, {"ZenkihiRuikeiNobiRitsu", "RuikeiHiritsu"})
+                     {"ZenkihiRuikei", "RuikeiZogen"}, {"ZenkihiRuikeiNobiRitsu", "RuikeiHiritsu"},
+                     {"KessanZenkiKingaku", "RuikeiZenKingaku"}, {"KessanZenkiKingakuUriageHi", "RuikeiZenKoseihi"},
+                     {"KessanTokiKingaku", "RuikeiTokiKingaku"}, {"KessanTokiKingakuUriageHi", "RuikeiTokiKoseihi"},
+                     {"KessanZenkiHiZogenGaku", "RuikeiZogen"}, {"KessanZenkiHiNobiRitsu", "RuikeiHiritsu"})
         Next
     End Sub
 

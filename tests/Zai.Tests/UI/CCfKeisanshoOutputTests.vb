@@ -51,7 +51,8 @@ Public Class CCfKeisanshoOutputTests
     End Function
 
     ''' <summary>08-51 after 08-31 took in the April vouchers 普通預金 / 売上高 110,000 and 材料仕入高 / 普通預金 10,000: 811's debit
-    ''' under 仕入支出 as 611's would be, and the operating cash flow (the subtotal's name in column D) the sale less it.</summary>
+    ''' under 仕入支出 as 611's would be, and the operating cash flow (the subtotal's name in column D) the sale less it; the
+    ''' book's title in D1, as its PDF prints it.</summary>
     <Fact>
     Public Sub StatementCountsTheVouchersInTheOperatingCashFlow()
         Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
@@ -72,6 +73,7 @@ Public Class CCfKeisanshoOutputTests
         Assert.True(book IsNot Nothing, "no statement was written")
         Using xls As New ExcelCreator.XlsCreator()
             xls.ReadBook(book)
+            Assert.Equal("キャッシュ・フロー計算書", Convert.ToString(xls.Cell("D1").Value))
             Dim amount = Function(column As String, name As String) Convert.ToDecimal(xls.Cell("H" & Enumerable.Range(6, 20).First(Function(r) Convert.ToString(xls.Cell(column & r).Value) = name)).Value)
             Assert.Equal("110000|-10000|100000", amount("E", "営業収入") & "|" & amount("E", "仕入支出") & "|" & amount("D", "営業活動によるキャッシュ・フロー"))
         End Using

@@ -68,13 +68,15 @@ Public Class Kb2GraphJobTests
     ''' September, 90,000 to September (the 販売費及び一般管理費 total, a sixth line, ran the report past its slots: "Index was
     ''' outside the bounds of the array.", no file). 五期: 支払手数料's share of the sales to September, 18.18 (whole percents,
     ''' 18.00, were printed). 分岐点: the month's and the cumulative 限界利益, 固定費 and 差引 (0 were printed), and the chart's
-    ''' break-even sales 10,000 / (100,000 / 110,000) = 11,000.
+    ''' break-even sales 10,000 / (100,000 / 110,000) = 11,000. 分岐点 at 13 (the year end, its own layout): the table's 売上高
+    ''' of the last period (50,000), this period (110,000) and its change, and the expense's line (all were printed 0).
     ''' </summary>
     <Theory>
-    <InlineData("mnuKb2GyosekiSuii", "ZaiKbGyosekiSuiiOutputEdit", "KamokuName#05: 当期純損益", "KamokuName#10: 当期純損益", "Kingaku06#05: +110,000", "Kingaku06#10: +90,000", "!販売費及び一般管理費")>
-    <InlineData("mnuKb2GokiUriageRiekiKankei", "ZaiKbGokiUriageRiekiKankeiOutputEdit", "Uriagehi5#\d+: +18\.18")>
-    <InlineData("mnuKb2HikakuSonnekiBunkiten", "ZaiKbHikakuSonnekiBunkitenOutputEdit", "Komento2#01: +110,000", "Komento2#02: +0\r?\n", "Komento2#03: +110,000", "Komento4#03: +100,000", "Komento4#04: +10,000", "Komento5#01: +90,000", "損益分岐点売上高 当期累計: 11000(\.0*)?\n")>
-    Public Sub PrintsItsFiguresBesideAnExpense(menuID As String, editName As String, ParamArray lines As String())
+    <InlineData("mnuKb2GyosekiSuii", "ZaiKbGyosekiSuiiOutputEdit", 9, "KamokuName#05: 当期純損益", "KamokuName#10: 当期純損益", "Kingaku06#05: +110,000", "Kingaku06#10: +90,000", "!販売費及び一般管理費")>
+    <InlineData("mnuKb2GokiUriageRiekiKankei", "ZaiKbGokiUriageRiekiKankeiOutputEdit", 9, "Uriagehi5#\d+: +18\.18")>
+    <InlineData("mnuKb2HikakuSonnekiBunkiten", "ZaiKbHikakuSonnekiBunkitenOutputEdit", 9, "Komento2#01: +110,000", "Komento2#02: +0\r?\n", "Komento2#03: +110,000", "Komento4#03: +100,000", "Komento4#04: +10,000", "Komento5#01: +90,000", "損益分岐点売上高 当期累計: 11000(\.0*)?\n")>
+    <InlineData("mnuKb2HikakuSonnekiBunkiten", "ZaiKbHikakuSonnekiBunkitenOutputEdit", 13, "Kingaku1#01: +50,000", "Kingaku2#01: +110,000", "Kingaku3#01: +60,000", "Kingaku2#\d+: +20,000")>
+    Public Sub PrintsItsFiguresBesideAnExpense(menuID As String, editName As String, month As Integer, ParamArray lines As String())
         Dim reports As String() = Nothing
         Dim shown As String = ""
         Dim job As New BMenuJob(Function(f)
@@ -88,7 +90,7 @@ Public Class Kb2GraphJobTests
                                                Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 8800982, 0, '0', @p0, 7, 20000, 2, 20000, 20000)", New Date(2026, 4, 15))
                                                Db.Exec("UPDATE M_ZaiKoteihiHiritsu SET KoteihiHiritsu = 50 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = 7 AND KiKbn = '1'")
                                                reports = Printed.Reports(editName, Sub() job.Run(menuID, Sub(screen)
-                                                                                                           DirectCast(screen.Controls.Find("uclShiteiTsuki", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 9
+                                                                                                           DirectCast(screen.Controls.Find("uclShiteiTsuki", True).Single(), ZaiFwTsukiAppointTextEditor).Value = month
                                                                                                            BMenuJob.Press(screen, 9)
                                                                                                            For Each chart As Object In Charts(screen)
                                                                                                                For Each series As Object In DirectCast(chart.Series, IEnumerable)
