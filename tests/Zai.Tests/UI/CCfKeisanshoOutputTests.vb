@@ -52,7 +52,7 @@ Public Class CCfKeisanshoOutputTests
 
     ''' <summary>08-51 after 08-31 took in the April vouchers 普通預金 / 売上高 110,000, 材料仕入高 / 普通預金 10,000 and 給料手当 /
     ''' 普通預金 25,000: 811's debit under 仕入支出 as 611's would be, 721's under その他の営業支出 as 741's, and the operating cash
-    ''' flow (the subtotal's name in column D) the sale less both.</summary>
+    ''' flow (the subtotal's name in column D) the sale less both; the book's title in D1, as its PDF prints it.</summary>
     <Fact>
     Public Sub StatementCountsTheVouchersInTheOperatingCashFlow()
         Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
@@ -74,6 +74,7 @@ Public Class CCfKeisanshoOutputTests
         Assert.True(book IsNot Nothing, "no statement was written")
         Using xls As New ExcelCreator.XlsCreator()
             xls.ReadBook(book)
+            Assert.Equal("キャッシュ・フロー計算書", Convert.ToString(xls.Cell("D1").Value))
             Dim amount = Function(column As String, name As String) Convert.ToDecimal(xls.Cell("H" & Enumerable.Range(6, 20).First(Function(r) Convert.ToString(xls.Cell(column & r).Value) = name)).Value)
             Assert.Equal("110000|-10000|-25000|75000", amount("E", "営業収入") & "|" & amount("E", "仕入支出") & "|" & amount("E", "その他の営業支出") & "|" & amount("D", "営業活動によるキャッシュ・フロー"))
         End Using
