@@ -41,7 +41,7 @@ Public Class ZaiKsGokiTaihiSonnekiOutputEdit
         Dim headers As DataTable = customInfo.GokiTaihiHeaderDs.Tables(0)
         Dim header As DataRow = headers.Rows(0)
         Dim months As Boolean = headers.Rows.Count > 1
-        AddHeaderText("txtKomonsakiName", Convert.ToString(header("KomonsakiName")))
+        AddKomonsakiNameText(Convert.ToString(header("KomonsakiName")), customInfo.OutputStyleDs.M_ZaiOutputStyle.Rows(0)("ShosaiSeizogenkaHyodai"), "TsukiKikan")
         AddHeaderText("txtKikan", If(months, "", KikanText(header) & "　") & "（単位：" & Convert.ToString(header("Tanni")) & "）")
         m_Headers = headers
         ' 月の範囲では明細の各行にその月(Tsukisu)のヘッダの期間と見出し（1か月なら期間はページの見出しに）

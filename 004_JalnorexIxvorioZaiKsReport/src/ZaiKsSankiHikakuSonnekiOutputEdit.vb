@@ -28,7 +28,7 @@ Public Class ZaiKsSankiHikakuSonnekiOutputEdit
     Private Sub ZaiKsSankiHikakuSonnekiOutputEdit_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim customInfo As ZaiKsSankiHikakuSonnekiOutputResultData = CType(Me.OutputInfo.Customize, ZaiKsSankiHikakuSonnekiOutputResultData)
         Dim header As DataRow = customInfo.SankiHikakuSonnekiHeaderDs.Tables(0).Rows(0)
-        AddHeaderText("txtKomonsakiName", Convert.ToString(header("KomonsakiName")))
+        AddKomonsakiNameText(Convert.ToString(header("KomonsakiName")), customInfo.OutputStyleDs.M_ZaiOutputStyle.Rows(0)("ShosaiSeizogenkaHyodai"))
         AddHeaderText("txtKikan", WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD")) & "　" & WarekiText(header("OutputGengo"), header("OutputNen"), header("OutputTsuki")) & "　（単位：" & Convert.ToString(header("Tanni")) & "）")
         SetColumnCaption("ZenzenkiKingaku", Convert.ToString(header("ZenZenkiTitle")))
         SetColumnCaption("ZenkiKingaku", Convert.ToString(header("ZenkiTitle")))

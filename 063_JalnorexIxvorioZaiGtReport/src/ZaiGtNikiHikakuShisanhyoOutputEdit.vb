@@ -11,12 +11,6 @@ Imports Jalnorex.Ixvorio.Zai.Gt.Data
 Public Class ZaiGtNikiHikakuShisanhyoOutputEdit
     Inherits ZaiFwListOutputEditBase
 
-    ''' <summary>顧問先名の見出し</summary>
-    Private txtKomonsakiName As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private komonsakiName As String
-    ''' <summary>製造原価報告書の表題（ヘッダの ChohyoFukudai）</summary>
-    Private chohyoFukudai As String
-
     Public Sub New()
         MyBase.New()
         Category = ZaiFwConst.Category.ShisanHyo
@@ -34,25 +28,10 @@ Public Class ZaiGtNikiHikakuShisanhyoOutputEdit
     Private Sub ZaiGtNikiHikakuShisanhyoOutputEdit_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim customInfo As ZaiGtNikiHikakuShisanhyouOutputResultData = CType(Me.OutputInfo.Customize, ZaiGtNikiHikakuShisanhyouOutputResultData)
         Dim header As DataRow = customInfo.NikiHikakuShisanhyoOutputHeaderDs(customInfo.HairetsuNumber).Tables(0).Rows(0)
-        komonsakiName = Convert.ToString(header("KomonsakiName"))
-        chohyoFukudai = Convert.ToString(header("ChohyoFukudai"))
-        txtKomonsakiName = AddHeaderText("txtKomonsakiName", komonsakiName)
+        AddKomonsakiNameText(Convert.ToString(header("KomonsakiName")), header("ChohyoFukudai"))
         AddHeaderText("txtKikan", WarekiText(header("ShutsuryokuGengo"), header("ShutsuryokuYear"), header("ShutsuryokuTsuki")) & "　" & Convert.ToString(header("RuikeiKikan")) & "　（単位：" & Convert.ToString(header("KingakuTanni")) & "）")
         SetColumnCaption("ZennenDogetsuZandaka", Convert.ToString(header("TitleDoKingaku")))
         Me.DataSource = customInfo.NikiHikakuShisanhyoOutputMeisaiDs(customInfo.HairetsuNumber).Tables(0)
-    End Sub
-
-    ''' <summary>
-    ''' ChohyoFukudai は製造原価の部（HyoKbn 5）の表題：Excel の出力(ZaiGtNikiHikakuShisanhyoOutputEditControl_exl)が
-    ''' 製造原価報告書のシートにだけ書くとおり、そのページの見出しにだけ付ける
-    ''' </summary>
-    Private Sub PageHeader_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader.Format
-        txtKomonsakiName.Text = komonsakiName & If(Convert.ToString(Me.Fields("HyoKbn").Value) = "5", "　" & chohyoFukudai, "")
-    End Sub
-
-    ''' <summary>製造原価の部は新しいページから</summary>
-    Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
-        NewPageByPart(Convert.ToString(Me.Fields("HyoKbn").Value) = "5")
     End Sub
 
 End Class

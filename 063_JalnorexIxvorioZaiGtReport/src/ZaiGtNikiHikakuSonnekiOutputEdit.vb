@@ -11,12 +11,6 @@ Imports Jalnorex.Ixvorio.Zai.Gt.Data
 Public Class ZaiGtNikiHikakuSonnekiOutputEdit
     Inherits ZaiFwListOutputEditBase
 
-    ''' <summary>顧問先名の見出し</summary>
-    Private txtKomonsakiName As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private komonsakiName As String
-    ''' <summary>製造原価報告書の表題（出力スタイルの ShosaiSeizogenkaHyodai）</summary>
-    Private seizogenkaHyodai As String
-
     Public Sub New()
         MyBase.New()
         Category = ZaiFwConst.Category.Gt
@@ -35,21 +29,9 @@ Public Class ZaiGtNikiHikakuSonnekiOutputEdit
     Private Sub ZaiGtNikiHikakuSonnekiOutputEdit_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim customInfo As ZaiGtNikiHikakuSonnekiOutputResultData = CType(Me.OutputInfo.Customize, ZaiGtNikiHikakuSonnekiOutputResultData)
         Dim header As DataRow = customInfo.NikiHikakuSonnekiHeaderDs(customInfo.HairetsuNumber).Tables(0).Rows(0)
-        komonsakiName = Convert.ToString(header("KomonsakiName"))
-        seizogenkaHyodai = Jalnorex.Ixvorio.Framework.Library.Strings.RemoveSpace(Convert.ToString(customInfo.OutputStyleDs.M_ZaiOutputStyle.Rows(0)("ShosaiSeizogenkaHyodai")))
-        txtKomonsakiName = AddHeaderText("txtKomonsakiName", komonsakiName)
+        AddKomonsakiNameText(Convert.ToString(header("KomonsakiName")), customInfo.OutputStyleDs.M_ZaiOutputStyle.Rows(0)("ShosaiSeizogenkaHyodai"))
         AddHeaderText("txtKikan", WarekiText(header("TeishutsuGengo"), header("TeishutsuNen"), header("TeishutsuTsuki")) & "分　（" & WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD")) & "）　（単位：" & Convert.ToString(header("Tanni")) & "）")
         Me.DataSource = customInfo.NikiHikakuSonnekiMeisaiDs(customInfo.HairetsuNumber).Tables(0)
-    End Sub
-
-    ''' <summary>製造原価の部（HyoKbn 5）のページの見出しにはその表題を付ける（二期比較試算表の帳票 ZaiGtNikiHikakuShisanhyoOutputEdit と同じく）</summary>
-    Private Sub PageHeader_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader.Format
-        txtKomonsakiName.Text = komonsakiName & If(Convert.ToString(Me.Fields("HyoKbn").Value) = "5", "　" & seizogenkaHyodai, "")
-    End Sub
-
-    ''' <summary>製造原価の部は新しいページから</summary>
-    Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
-        NewPageByPart(Convert.ToString(Me.Fields("HyoKbn").Value) = "5")
     End Sub
 
 End Class

@@ -11,12 +11,6 @@ Imports Jalnorex.Ixvorio.Zai.Gt.Data
 Public Class ZaiGtRengetsuSonneki3OutputEdit
     Inherits ZaiFwListOutputEditBase
 
-    ''' <summary>顧問先名の見出し</summary>
-    Private txtKomonsakiName As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private komonsakiName As String
-    ''' <summary>製造原価報告書の表題（出力スタイルの ShosaiSeizogenkaHyodai）</summary>
-    Private seizogenkaHyodai As String
-
     Public Sub New()
         MyBase.New()
         Category = ZaiFwConst.Category.Gt
@@ -49,28 +43,13 @@ Public Class ZaiGtRengetsuSonneki3OutputEdit
     Private Sub ZaiGtRengetsuSonneki3OutputEdit_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Dim customInfo As ZaiGtRengetsuSonnekiResultData = CType(Me.OutputInfo.Customize, ZaiGtRengetsuSonnekiResultData)
         Dim header As DataRow = customInfo.RengetsuSonnekiOutputHeaderDs(customInfo.HairetsuNumber).Tables(0).Rows(0)
-        komonsakiName = Convert.ToString(header("KomonsakiName"))
-        seizogenkaHyodai = Jalnorex.Ixvorio.Framework.Library.Strings.RemoveSpace(Convert.ToString(customInfo.OutputStyle.M_ZaiOutputStyle.Rows(0)("ShosaiSeizogenkaHyodai")))
-        txtKomonsakiName = AddHeaderText("txtKomonsakiName", komonsakiName)
+        AddKomonsakiNameText(Convert.ToString(header("KomonsakiName")), customInfo.OutputStyle.M_ZaiOutputStyle.Rows(0)("ShosaiSeizogenkaHyodai"))
         AddHeaderText("txtKikan", WarekiText(header("TeishutsuGengo"), header("TeishutsuNen"), header("TeishutsuTsuki")) & "分　（" & WarekiText(header("FromJigyoNendoGGG"), header("FromJigyoNendoYY"), header("FromJigyoNendoMM"), header("FromJigyoNendoDD")) & "～" & WarekiText(header("ToJigyoNendoGGG"), header("ToJigyoNendoYY"), header("ToJigyoNendoMM"), header("ToJigyoNendoDD")) & "）　（単位：千円）")
         ' 月の列の見出しはヘッダの各月
         For i As Integer = 1 To 12
             SetColumnCaption("Kingaku" & i, Convert.ToString(header("Tsuki" & i)) & "月")
         Next
         Me.DataSource = customInfo.RengetsuSonnekiOutputMeisaiDs(customInfo.HairetsuNumber).Tables(0)
-    End Sub
-
-    ''' <summary>
-    ''' 製造原価の部（HyoKbn 5）のページの見出しにはその表題を付ける（Excel の出力(ZaiGtRengetsuSonnekiOutputControl.exl)が
-    ''' 製造原価報告書のシートに書くとおり）
-    ''' </summary>
-    Private Sub PageHeader_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader.Format
-        txtKomonsakiName.Text = komonsakiName & If(Convert.ToString(Me.Fields("HyoKbn").Value) = "5", "　" & seizogenkaHyodai, "")
-    End Sub
-
-    ''' <summary>製造原価の部は新しいページから</summary>
-    Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
-        NewPageByPart(Convert.ToString(Me.Fields("HyoKbn").Value) = "5")
     End Sub
 
 End Class

@@ -34,6 +34,9 @@ Public Class KsSankiHikakuSonnekiReportTests
         Next
         data.FromTsukisu = 4
         data.ToTsukisu = 6
+        ' The output style the logic hands with the figures (its cost report's title heads the cost part's page).
+        data.OutputStyleDs = New Jalnorex.Ixvorio.Zai.Fw.Data.ZaiOutputStyleData()
+        data.OutputStyleDs.M_ZaiOutputStyle.Rows.Add("0001", 1)
 
         Dim text As String = ReportPdfText.Print(context, "ZaiKsSankiHikakuSonnekiOutputEditControl", data)
 

@@ -77,6 +77,9 @@ Public Class M5KsGokiTaihiReportTests
         data.OutputDataFlg = True
         data.GokiTaihiHeaderDs = header
         data.GokiTaihiMeisaiDs = meisai
+        ' The output style the logic hands with the figures (its cost report's title heads the cost part's page).
+        data.OutputStyleDs = New Jalnorex.Ixvorio.Zai.Fw.Data.ZaiOutputStyleData()
+        data.OutputStyleDs.M_ZaiOutputStyle.Rows.Add("0001", 1)
         Return ReportPdfText.Print(context, className, data)
     End Function
 

@@ -30,6 +30,14 @@ Namespace Zai.Fw.Report
         Private ReadOnly m_Formats As New Dictionary(Of TextBox, String)()
         ''' <summary>前の明細の部（NewPageByPart に渡した値）</summary>
         Private m_Part As Object
+        ''' <summary>顧問先名の見出し（AddKomonsakiNameText で加えたとき）と顧問先名</summary>
+        Private m_txtKomonsakiName As TextBox
+        Private m_KomonsakiName As String
+        ''' <summary>製造原価報告書の表題（製造原価の部のページの見出しに付ける）</summary>
+        Private m_SeizogenkaHyodai As String
+        ''' <summary>月ごとにページを改める帳票のその月の列（製造原価の部はその月の中でだけページを改める）と前の明細のその値</summary>
+        Private m_GroupField As String
+        Private m_Group As Object
 
         Public Sub New()
             MyBase.New()
@@ -74,6 +82,40 @@ Namespace Zai.Fw.Report
         Protected Sub NewPageByPart(ByVal part As Object)
             Detail.NewPage = If(m_Part IsNot Nothing AndAlso Not Object.Equals(part, m_Part), NewPage.Before, NewPage.None)
             m_Part = part
+        End Sub
+
+        ''' <summary>
+        ''' 顧問先名の見出しを加え、製造原価の部（帳票データの HyoKbn 5）を新しいページから出してそのページの見出しに
+        ''' 表題 seizogenkaHyodai（出力スタイルの ShosaiSeizogenkaHyodai）を付ける。groupField は月ごとにページを改める帳票のその月の列
+        ''' </summary>
+        Protected Function AddKomonsakiNameText(ByVal komonsakiName As String, ByVal seizogenkaHyodai As Object, Optional ByVal groupField As String = Nothing) As TextBox
+            m_KomonsakiName = komonsakiName
+            m_SeizogenkaHyodai = Jalnorex.Ixvorio.Framework.Library.Strings.RemoveSpace(Convert.ToString(seizogenkaHyodai))
+            m_GroupField = groupField
+            m_txtKomonsakiName = AddHeaderText("txtKomonsakiName", komonsakiName)
+            Return m_txtKomonsakiName
+        End Function
+
+        ''' <summary>明細が製造原価の部（HyoKbn 5）か</summary>
+        Private Function IsSeizogenkaPart() As Boolean
+            Return Convert.ToString(Me.Fields("HyoKbn").Value) = "5"
+        End Function
+
+        ''' <summary>製造原価の部のページの見出しにはその表題を付ける</summary>
+        Private Sub ZaiFwListOutputEditBase_PageHeaderFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader.Format
+            If m_txtKomonsakiName Is Nothing Then Return
+            m_txtKomonsakiName.Text = m_KomonsakiName & If(IsSeizogenkaPart(), "　" & m_SeizogenkaHyodai, "")
+        End Sub
+
+        ''' <summary>製造原価の部は新しいページから（月ごとにページを改める帳票ではその月の中でだけ）</summary>
+        Private Sub ZaiFwListOutputEditBase_DetailFormat(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
+            If m_txtKomonsakiName Is Nothing Then Return
+            If m_GroupField IsNot Nothing Then
+                Dim group As Object = Me.Fields(m_GroupField).Value
+                If Not Object.Equals(group, m_Group) Then m_Part = Nothing
+                m_Group = group
+            End If
+            NewPageByPart(IsSeizogenkaPart())
         End Sub
 
         ''' <summary>帳票名を設定する</summary>
