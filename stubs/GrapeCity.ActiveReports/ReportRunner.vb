@@ -8,8 +8,9 @@
 ' A section's NewColumn starts the next column of the report's detail (a new page after its last column, or where
 ' it has one); a sub-report in such a detail begins in the column the report is in. Controls below a sub-report
 ' that grew move down by what it grew.
-' Text boxes bound by DataField take the current record's field. The pages it builds are lists of
-' the controls' final texts and positions (inches).
+' Text boxes bound by DataField take the current record's field; a group's end is found by reading ahead, so the
+' footers of groups that end before the last record see the next record in their events, and their bound boxes
+' the ended group's last record. The pages it builds are lists of the controls' final texts and positions (inches).
 Imports System.Data
 Imports GrapeCity.ActiveReports.Document.Section
 Imports GrapeCity.ActiveReports.SectionReportModel
@@ -66,6 +67,8 @@ Namespace GrapeCity.ActiveReports
         Private m_GroupStartPage As Integer()
         Private m_OpenHeaderItems As List(Of PageItem)()
         Private m_OpeningGroup As Integer = -1
+        ''' <summary>While groups end before the last record: the ended group's last record, which bound boxes take.</summary>
+        Private m_EndedValues As Object()
 
         Friend Sub New(ByVal report As SectionReport)
             Me.New(report, False)
@@ -192,10 +195,11 @@ Namespace GrapeCity.ActiveReports
                         End If
                     Next
                     If firstChanged >= 0 Then
-                        ' Footers of the groups that end see the record that ended them.
-                        RestoreFields(prevValues)
+                        ' The engine reads ahead to find a group's end: the footers' events see the next record,
+                        ' their bound boxes the ended group's last one.
+                        m_EndedValues = prevValues
                         CloseGroups(firstChanged)
-                        RestoreFields(values)
+                        m_EndedValues = Nothing
                     End If
                 End If
                 If firstChanged >= 0 Then OpenGroups(firstChanged)
@@ -637,6 +641,11 @@ Namespace GrapeCity.ActiveReports
 
         Private Sub BindControls(ByVal sec As SectionReportModel.Section)
             Dim fields As FieldCollection = m_Report.Fields
+            Dim nextValues As Object() = Nothing
+            If m_EndedValues IsNot Nothing Then
+                nextValues = SnapshotFields()
+                RestoreFields(m_EndedValues)
+            End If
             For Each c As ARControl In sec.Controls
                 If String.IsNullOrEmpty(c.DataField) OrElse Not fields.Contains(c.DataField) Then Continue For
                 Dim v As Object = fields(c.DataField).Value
@@ -648,6 +657,7 @@ Namespace GrapeCity.ActiveReports
                     DirectCast(c, ARTextControl).Text = If(v Is Nothing OrElse TypeOf v Is DBNull, "", Convert.ToString(v))
                 End If
             Next
+            RestoreFields(nextValues)
         End Sub
 
         Private Function ControlText(ByVal c As ARControl) As String

@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Reflection
+Imports System.Text.RegularExpressions
 Imports Jalnorex.Ixvorio.Zai.Fw.Data
 Imports Jalnorex.Ixvorio.Zai.Fw.UI
 Imports Jalnorex.Ixvorio.Zai.Sw.UI
@@ -7,8 +8,9 @@ Imports Jalnorex.Ixvorio.Zai.Sw.UI
 Namespace UI
 
     ''' <summary>
-    ''' The journal check list screen (mnuSwCheckListOutput, frmZaiSwCheckListOutput): F9 with May as the output
-    ''' months and PDF chosen prints the month's vouchers (the screen opened by its menu button); a voucher 741/131 of 7,531 written for 20 May is on the list.
+    ''' The journal check list screen (mnuSwCheckListOutput, frmZaiSwCheckListOutput): F9 with April to May as the output
+    ''' months and PDF chosen prints the months' vouchers (the screen opened by its menu button); a voucher 741/131 of 7,531 written for 20 May is on the list.
+    ''' Each month's 合計 counts its own vouchers, in the standard and the 圧縮 style: April's two 伝票枚数 2, May's one 1.
     ''' </summary>
     <Collection("Database")>
     Public Class M2SwCheckListOutputTests
@@ -17,13 +19,15 @@ Namespace UI
         <Fact>
         Public Sub F9ListsTheMonthsVoucher()
             Dim ds As New ZaiShiwakeDenpyoData()
-            Dim row = ds.M_ZaiShiwakeDenpyo.NewM_ZaiShiwakeDenpyoRow()
-            row.JimushoID = "0001" : row.NaibuID = 1 : row.SerialNumber = 9861 : row.DeleteKbn = False : row.KessanKbn = "0"
-            row.DenpyoDate = New Date(2026, 5, 20) : row.KariKamokuNaibuID = 7 : row.KashiKamokuNaibuID = 2
-            row.KariKazeiKbn = 0 : row.KashiKazeiKbn = 0 : row.KariZeiritsuKbn = "0" : row.KashiZeiritsuKbn = "0"
-            row.KariInputKbn = "0" : row.KashiInputKbn = "0" : row.Kingaku = 7531 : row.KariHasseigaku = 7531 : row.KashiHasseigaku = 7531
-            row.Tekiyo = "checklist" : row.DenpyoNumber = 61 : row.InputSortNumber = 9861
-            ds.M_ZaiShiwakeDenpyo.AddM_ZaiShiwakeDenpyoRow(row)
+            For Each v In {(9861, New Date(2026, 5, 20), 7531), (9862, New Date(2026, 4, 10), 4410), (9863, New Date(2026, 4, 12), 4412)}
+                Dim row = ds.M_ZaiShiwakeDenpyo.NewM_ZaiShiwakeDenpyoRow()
+                row.JimushoID = "0001" : row.NaibuID = 1 : row.SerialNumber = v.Item1 : row.DeleteKbn = False : row.KessanKbn = "0"
+                row.DenpyoDate = v.Item2 : row.KariKamokuNaibuID = 7 : row.KashiKamokuNaibuID = 2
+                row.KariKazeiKbn = 0 : row.KashiKazeiKbn = 0 : row.KariZeiritsuKbn = "0" : row.KashiZeiritsuKbn = "0"
+                row.KariInputKbn = "0" : row.KashiInputKbn = "0" : row.Kingaku = v.Item3 : row.KariHasseigaku = v.Item3 : row.KashiHasseigaku = v.Item3
+                row.Tekiyo = "checklist" : row.DenpyoNumber = v.Item1 - 9800 : row.InputSortNumber = v.Item1
+                ds.M_ZaiShiwakeDenpyo.AddM_ZaiShiwakeDenpyoRow(row)
+            Next
             Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
             Directory.CreateDirectory(dir)
             Dim before = Directory.GetFiles(dir)
@@ -40,10 +44,13 @@ Namespace UI
                                          Dim f As frmZaiSwCheckListOutput = Application.OpenForms.OfType(Of frmZaiSwCheckListOutput)().FirstOrDefault()
                                          If f Is Nothing Then Return "the menu opened no screen"
                                          DirectCast(f.Controls.Find("optPdf", True)(0), RadioButton).Checked = True
-                                         DirectCast(f.Controls.Find("uclOutputFromMonth", True)(0), ZaiFwTsukiAppointTextEditor).Value = 5
+                                         DirectCast(f.Controls.Find("uclOutputFromMonth", True)(0), ZaiFwTsukiAppointTextEditor).Value = 4
                                          DirectCast(f.Controls.Find("uclOutputToMonth", True)(0), ZaiFwTsukiAppointTextEditor).Value = 5
-                                         GetType(frmZaiSwCheckListOutput).GetMethod("frmZaiSwCheckListOutput_F9KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
-                                         Application.DoEvents()
+                                         For Each style As String In {"optOutputStyle0", "optOutputStyle1"}
+                                             DirectCast(f.Controls.Find(style, True)(0), RadioButton).Checked = True
+                                             GetType(frmZaiSwCheckListOutput).GetMethod("frmZaiSwCheckListOutput_F9KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
+                                             Application.DoEvents()
+                                         Next
                                          f.Close()
                                          Return Nothing
                                      Finally
@@ -55,13 +62,23 @@ Namespace UI
                                      End Try
                                  End Function, TimeSpan.FromSeconds(90))
             Finally
-                Call New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiShiwakeDenpyoDac().DeleteInfo("0001", 1, 9861)
+                For Each serial As Integer In {9861, 9862, 9863}
+                    Call New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiShiwakeDenpyoDac().DeleteInfo("0001", 1, serial)
+                Next
             End Try
             Assert.True(failure Is Nothing, failure)
-            Dim printed As String = Directory.GetFiles(dir).Except(before).Select(Function(p) File.ReadAllText(p)).
-                                    SingleOrDefault(Function(t) t.StartsWith("Report: ZaiSwCheckList"))
-            Assert.True(printed IsNot Nothing, "no check list was printed")
-            Assert.Contains("7,531", printed)
+            For Each report As String In {"ZaiSwCheckListStandardOutputEdit", "ZaiSwCheckListAsshukuOutputEdit"}
+                Dim printed As String = Directory.GetFiles(dir).Except(before).Select(Function(p) File.ReadAllText(p)).
+                                        SingleOrDefault(Function(t) t.StartsWith("Report: " & report))
+                Assert.True(printed IsNot Nothing, "no check list was printed: " & report)
+                Assert.Contains("7,531", printed)
+                ' Each month on a page of its own (月別改ページ する), its count in its 合計 line.
+                Dim pages As String() = printed.Split({"=== Page "}, StringSplitOptions.None)
+                Dim april As String = pages.Single(Function(p) p.Contains("4,410"))
+                Dim may As String = pages.Single(Function(p) p.Contains("7,531"))
+                Assert.Matches(New Regex(" TextBox DenpyoMaisu: 2\r?$", RegexOptions.Multiline), april)
+                Assert.Matches(New Regex(" TextBox DenpyoMaisu: 1\r?$", RegexOptions.Multiline), may)
+            Next
         End Sub
 
         ''' <summary>
