@@ -5203,7 +5203,9 @@ GO
 -- side's posted amount Kari/KashiHasseigaku (lead's reading, 04:36: 051 adds the side's tax on top only with direct
 -- posting, so the output amount is the one without it); IsMenzei is the client's tax-exempt state as 042 ZaiShohizeiSetting
 -- reads it (KazeiKbn '0' and no tax calculation for the exempt, MenzeiShohizeiCalcKbn). Each side's rate and its name come from
--- M_ZaiZeiritsu for the voucher's date, as the voucher search (routines.sql) takes them. The typed set's other columns (tax
+-- M_ZaiZeiritsu for the voucher's date, as the voucher search (routines.sql) takes them, and each side's SeikyuYukoKbn from
+-- its tax category (M_ZaiKazeiKbn), as the voucher search takes it (024 ZaiFw2VShiwakeDenpyoOutputBaseDac keeps the taxable
+-- purchase vouchers by it, 03-31's 課税仕入伝票のみ). The typed set's other columns (tax
 -- and invoice names, output tax amounts, notes) are not in it: how the original view derived them is not in the code.
 -- A voucher that keeps its outside tax (IsZeigakuDenpyoOmit, a side of InputKbn 1, none of 2) stands as two rows, the typed
 -- set's IsZeinukiSeparation (its readers sort by SerialNumber, IsZeinukiSeparation): the voucher with its tax columns 0, and
@@ -5224,7 +5226,8 @@ SELECT D.*,
        RK.HojoShiyoKbn AS KariHojoShiyoKbn, SK.HojoShiyoKbn AS KashiHojoShiyoKbn,
        D.KariHasseigaku AS OutputKariKingaku, D.KashiHasseigaku AS OutputKashiKingaku,
        CAST(CASE WHEN KI.KazeiKbn = '0' AND ISNULL(BI.MenzeiShohizeiCalcKbn, 0) = 0 THEN 1 ELSE 0 END AS bit) AS IsMenzei,
-       RZ.Zeiritsu AS KariZeiritsu, RZ.ZeiritsuName AS KariZeiritsuName, SZ.Zeiritsu AS KashiZeiritsu, SZ.ZeiritsuName AS KashiZeiritsuName
+       RZ.Zeiritsu AS KariZeiritsu, RZ.ZeiritsuName AS KariZeiritsuName, SZ.Zeiritsu AS KashiZeiritsu, SZ.ZeiritsuName AS KashiZeiritsuName,
+       RC.SeikyuYukoKbn AS KariSeikyuYukoKbn, SC.SeikyuYukoKbn AS KashiSeikyuYukoKbn
   FROM (SELECT JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, NaibuTorihikiKbn, InputSortNumber, DenpyoNumber, DenpyoDate,
                KariKamokuNaibuID, KariHojoNaibuID, KariBumonNaibuID, KariKingaku, KariHasseigaku,
                CASE WHEN TaxApart = 1 THEN 0 ELSE KariKariUkeShohizei END AS KariKariUkeShohizei,
@@ -5275,6 +5278,8 @@ SELECT D.*,
   LEFT JOIN M_CmmZaiKomonsakiBumonInfo AS SB ON SB.JimushoID = D.JimushoID AND SB.NaibuID = D.NaibuID AND SB.BumonNaibuID = D.KashiBumonNaibuID
   LEFT JOIN M_ZaiZeiritsu AS RZ ON RZ.JimushoID = D.JimushoID AND RZ.ZeiritsuKbn = D.KariZeiritsuKbn AND CAST(D.DenpyoDate AS datetime) BETWEEN RZ.ZeiritsuTekiyoKikanFrom AND RZ.ZeiritsuTekiyoKikanTo
   LEFT JOIN M_ZaiZeiritsu AS SZ ON SZ.JimushoID = D.JimushoID AND SZ.ZeiritsuKbn = D.KashiZeiritsuKbn AND CAST(D.DenpyoDate AS datetime) BETWEEN SZ.ZeiritsuTekiyoKikanFrom AND SZ.ZeiritsuTekiyoKikanTo
+  LEFT JOIN M_ZaiKazeiKbn AS RC ON RC.JimushoID = D.JimushoID AND RC.NaibuID = D.NaibuID AND RC.KazeiKbn = D.KariKazeiKbn
+  LEFT JOIN M_ZaiKazeiKbn AS SC ON SC.JimushoID = D.JimushoID AND SC.NaibuID = D.NaibuID AND SC.KazeiKbn = D.KashiKazeiKbn
 GO
 
 -- V_ZaiMotochoShiwakeDenpyo: the vouchers as the search ledger reads them (024 ZaiFw2VMotochoShiwakeDenpyoDac for 046
@@ -5345,11 +5350,13 @@ GO
 -- ZaiFw2VShiwakeDenpyoDac, 025 ZaiSwShiwakeDenpyoViewDac, 031 ZaiFw2DenpyoSearchLogic, 037 ZaiSpHonshitenResultDac, 011
 -- ZaiFtSharedImportDac): a view here too, as V_ZaiShiwakeDenpyoOutput, with the columns it had as a table. Each side's account
 -- code/char/name/display name/sub-account use, sub-account code/names and department code/name come from those masters;
--- the other derived columns (KariSearchCode, KashiSearchCode, KariInputKbnName1, KariInputKbnName2, KariInputKbnName3, KariZeiritsu, KariZeiritsuName, KariKazeiKbnName1, KariKazeiKbnName2, KariKazeiYukoKbn, KariSeikyuYukoKbn, KariSeikyuKbnCode, KariSeikyuKbnName, KariSeikyuKbnName2, KariSeikyuKbnName3, KashiInputKbnName1, KashiInputKbnName2, KashiInputKbnName3, KashiZeiritsu, KashiZeiritsuName, KashiKazeiKbnName1, KashiKazeiKbnName2, KashiKazeiYukoKbn, KashiSeikyuYukoKbn, KashiSeikyuKbnCode, KashiSeikyuKbnName, KashiSeikyuKbnName2, KashiSeikyuKbnName3, FusenTitle, FusenText, FusenColorKbn, ZeikomiKingaku) are NULL: how the original view derived them is not in the code.
+-- each side's search code (Kari/KashiSearchCode, text as VZaiShiwakeDenpyoData types it) is the account code padded to 4 and
+-- the sub-account code to 3, as 031 ZaiFw2DenpyoSearchLogic builds the bounds it searches them between;
+-- the other derived columns (KariInputKbnName1, KariInputKbnName2, KariInputKbnName3, KariZeiritsu, KariZeiritsuName, KariKazeiKbnName1, KariKazeiKbnName2, KariKazeiYukoKbn, KariSeikyuYukoKbn, KariSeikyuKbnCode, KariSeikyuKbnName, KariSeikyuKbnName2, KariSeikyuKbnName3, KashiInputKbnName1, KashiInputKbnName2, KashiInputKbnName3, KashiZeiritsu, KashiZeiritsuName, KashiKazeiKbnName1, KashiKazeiKbnName2, KashiKazeiYukoKbn, KashiSeikyuYukoKbn, KashiSeikyuKbnCode, KashiSeikyuKbnName, KashiSeikyuKbnName2, KashiSeikyuKbnName3, FusenTitle, FusenText, FusenColorKbn, ZeikomiKingaku) are NULL: how the original view derived them is not in the code.
 CREATE VIEW V_ZaiShiwakeDenpyoInput AS
 SELECT D.*,
-       CAST(NULL AS int) AS KariSearchCode,
-       CAST(NULL AS int) AS KashiSearchCode,
+       LEFT(CAST(RK.KamokuCode AS nvarchar(10)) + SPACE(4), 4) + LEFT(ISNULL(RH.HojoCode, '') + SPACE(3), 3) AS KariSearchCode,
+       LEFT(CAST(SK.KamokuCode AS nvarchar(10)) + SPACE(4), 4) + LEFT(ISNULL(SH.HojoCode, '') + SPACE(3), 3) AS KashiSearchCode,
        RK.KamokuCode AS KariKamokuCode,
        RK.KamokuCodeChar AS KariKamokuCodeChar,
        RK.KamokuName AS KariKamokuName,

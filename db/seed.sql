@@ -1761,15 +1761,17 @@ INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemNa
 INSERT INTO M_ZaiKbnNameInfo (JimushoID, KbnNameID, KbnNameItemID, KbnNameItemName1, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'35', N'7', N'営業収支表', N'zai01', N'2026-04-01');
 -- the element ranges the consumption-tax account summary reads (028 ZaiShKamokuShukeihyoOutputCreateLogic.GetYosoShikibetsuIDList;
 -- CreateYosoShikibetsuData takes the first row of each): element codes under the roots the seed already names (assets '1',
--- liabilities '2', revenue '4', expenses '5', manufacturing '6')
+-- liabilities '2', revenue '4', expenses '5', manufacturing '6'); the tangible fixed assets' range is 建物's '15', the
+-- intangible ones' '10', a code no account starts with (GetYosoOutputKbn puts an account under the first range that begins
+-- its code, so neither may begin 普通預金's '12' or 売掛金's '13')
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeUriage', N'41', N'0', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeKengyoUriagedaka', N'42', N'0', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeSonnekiChosei', N'43', N'0', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeEigyogaiRieki', N'44', N'0', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeTokubetsuRieki', N'45', N'0', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeRyudoShisan', N'11', N'0', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeYukeiKoteiShisan', N'12', N'0', N'zai01', N'2026-04-01');
-INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeMukeiKoteiShisan', N'13', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeYukeiKoteiShisan', N'15', N'0', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeMukeiKoteiShisan', N'10', N'0', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeToshiSonotaShisan', N'14', N'0', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'KoteiShisan', N'15', N'0', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeKurinobeShisan', N'16', N'0', N'zai01', N'2026-04-01');
@@ -1951,9 +1953,9 @@ SELECT G.JimushoID, G.NaibuID, C.ChohyoNumber, L.HyoKbn, L.Renban, N'1', N'1', G
  CROSS JOIN (SELECT 7 AS ChohyoNumber UNION ALL SELECT 9) AS C
  WHERE G.JimushoID = N'0001' AND G.NaibuID = 1;
 -- the range of the fixed-asset accounts whose deductions the statements clear (ProcGassan, .5.vb: it reads the accounts under
--- the element RangeKoteishisanKashidaore, and a range with no account is Nothing): the tangible fixed assets' head 12
--- (RangeYukeiKoteiShisan above)
-INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeKoteishisanKashidaore', N'12', N'0', N'zai01', N'2026-04-01');
+-- the element RangeKoteishisanKashidaore, and a range with no account is Nothing): the tangible fixed assets' head 15
+-- (建物's, RangeYukeiKoteiShisan above)
+INSERT INTO M_ZaiYosoShikibetsu (JimushoID, NaibuID, YosoShikibetsuID, YosoKbn, KamokuKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'RangeKoteishisanKashidaore', N'15', N'0', N'zai01', N'2026-04-01');
 -- the lines of the closing statements in report form (report number 8, which 032 ZaiKsCreateChukanKessanBusinessLogic
 -- reads for paper kinds "2"/"3", and always for the XBRL and CSV statements: tables HyoKbn 1-3 balance sheet, 4 income
 -- statement): the lines of report 5 above, its profit-and-loss table as table 4, but its net-assets and profit lines

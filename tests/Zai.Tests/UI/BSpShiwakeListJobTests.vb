@@ -176,6 +176,49 @@ Public Class BSpShiwakeListJobTests
         Assert.Single(job.Messages)
     End Sub
 
+    ''' <summary>
+    ''' 13-33's F5 仕訳検索 over April's list with 貸方科目 131 - 131 typed and 確認: the list shows the vouchers that credit
+    ''' 普通預金 (4/12 611/131 22,000 and 4/15 741/131 20,000), not the one that doesn't (4/10 131/511 110,000).
+    ''' </summary>
+    <Fact>
+    Public Sub ASearchByTheCreditAccountListsItsVouchers()
+        Dim shown As New List(Of Integer)()
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiSpTsukiShitei" Then Return BMenuJob.Yes(f)
+                                    DirectCast(f.Controls.Find("uclFromDenpyoMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                    DirectCast(f.Controls.Find("uclToDenpyoMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                    DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
+                                    Return True
+                                End Function)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                For Each v In {New With {.Serial = 99437, .Day = 10, .Kari = 2, .Kashi = 5, .Kingaku = 110000D}, New With {.Serial = 99438, .Day = 12, .Kari = 6, .Kashi = 2, .Kingaku = 22000D},
+                               New With {.Serial = 99439, .Day = 15, .Kari = 7, .Kashi = 2, .Kingaku = 20000D}}
+                    Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES (@p0, @p1, @p2, 0, '0', @p3, @p4, @p6, @p5, @p6, @p6)",
+                         "0001", 1, v.Serial, New Date(2026, 4, v.Day), v.Kari, v.Kashi, v.Kingaku)
+                Next
+                job.Run("mnuSpShiwakeList", Sub(screen)
+                                                BMenuJob.Press(screen, 5)
+                                                Dim search As Form = Application.OpenForms.Cast(Of Form)().Single(Function(f) f.Name = "frmZaiSpShiwakeSearchShiji")
+                                                For Each name As String In {"uclKashiKamokuHojoFrom", "uclKashiKamokuHojoTo"}
+                                                    Dim account As Control = search.Controls.Find(name, True).Single().Controls.Find("txtKamokuCode", False).Single()
+                                                    BMenuJob.Type(account.Controls.Find("txtKamokuCode", False).Single(), "131")
+                                                    PMsPage01JobTests.Validated(account)
+                                                Next
+                                                DirectCast(search.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                                Application.DoEvents()
+                                                Dim list As DataTable = DirectCast(DirectCast(screen.Controls.Find("dgdShiwakeDenpyo", True).Single(), Jalnorex.Ixvorio.Framework.UI.JalnorexMultiRowSheetEx).DataSource, DataTable)
+                                                shown.AddRange(list.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("SerialNumber"))))
+                                            End Sub)
+            Finally
+                Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = @p0 AND NaibuID = @p1 AND SerialNumber IN (@p2, @p3, @p4)", "0001", 1, 99437, 99438, 99439)
+            End Try
+        End Using
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal({99438, 99439}, shown.ToArray())
+    End Sub
+
     Private Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)
         Using cmd As New SqlCommand(sql, con)
             For i As Integer = 0 To values.Length - 1

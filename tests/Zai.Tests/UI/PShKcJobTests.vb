@@ -81,7 +81,8 @@ Public Class PShKcJobTests
     End Sub
 
     ''' <summary>03-34: with the months typed, F9 runs the summary without an error; after the April sale (110,000, its 11,000
-    ''' tax kept apart) 仮受消費税 341 prints the tax as its change, as the balances post it.</summary>
+    ''' tax kept apart) 仮受消費税 341 prints the tax as its change, as the balances post it, and 普通預金 131 prints among the
+    ''' lines ahead of the sections, not in the 固定資産等 section that follows 支出（損益）計.</summary>
     <Fact>
     Public Sub AccountSummaryF9RunsForTheTypedMonths()
         Dim job As New BMenuJob(Function(f) False)
@@ -104,6 +105,9 @@ Public Class PShKcJobTests
         Assert.DoesNotContain(job.Messages, Function(m) m.Contains("エラー"))
         Dim line As String = Regex.Match(texts.Single(), " Text KamokuCode\((\d+)\): 341\r?$", RegexOptions.Multiline).Groups(1).Value
         Assert.Matches(New Regex(" Text ZogenGaku\(" & line & "\): +11,000\r?$", RegexOptions.Multiline), texts.Single())
+        Dim bank As Integer = CInt(Regex.Match(texts.Single(), " Text KamokuCode\((\d+)\): 131\r?$", RegexOptions.Multiline).Groups(1).Value)
+        Dim expenses As Integer = CInt(Regex.Match(texts.Single(), " Text HyojiName\((\d+)\): 支出（損益）計\r?$", RegexOptions.Multiline).Groups(1).Value)
+        Assert.True(bank < expenses, "普通預金 on line " & bank & ", after 支出（損益）計 on line " & expenses)
     End Sub
 
     ''' <summary>03-34 with its 出力様式 as seeded (補助明細 設定に従う, the choice its F6 page shows first) and 511 set to output

@@ -147,7 +147,18 @@ Public Class ShTaxSheetJobTests
         Assert.Equal("343|4|21|741|支払手数料||131|普通預金||4,321|sh error", voucher)
     End Sub
 
-    Private Shared Function PrintedAfterASaleAndAPurchase(ByVal job As String, ByVal editClass As String) As String
+    ''' <summary>03-31 科目内訳明細書 after the same vouchers with 出力対象伝票 課税仕入伝票のみ出力 chosen: F9 prints the purchase (611,
+    ''' 22,000), not the sale.</summary>
+    <Fact>
+    Public Sub TheAccountSheetOfTaxablePurchasesPrintsThePurchase()
+        Dim text As String = PrintedAfterASaleAndAPurchase("mnuShKamokuOutput", "ZaiShKamokuOutputEdit",
+                                                           Sub(screen) DirectCast(screen.Controls.Find("optKazeiShiireDenpyo1", True).Single(), RadioButton).Checked = True)
+        Dim line As String = Regex.Match(text, " Text KamokuCode\((\d+)\): 611\r?$", RegexOptions.Multiline).Groups(1).Value
+        Assert.Matches(New Regex(" ZeinukiKingaku\(" & line & "\): +22,000\r?$", RegexOptions.Multiline), text)
+        Assert.DoesNotMatch(New Regex(" KamokuCode\(\d+\): 511\r?$", RegexOptions.Multiline), text)
+    End Sub
+
+    Private Shared Function PrintedAfterASaleAndAPurchase(ByVal job As String, ByVal editClass As String, Optional ByVal choose As Action(Of Form) = Nothing) As String
         Dim texts As String() = Nothing
         Dim run As New BMenuJob(Function(f) False)
         Using con As SqlConnection = Connection.Create("Pap05DB")
@@ -166,6 +177,7 @@ Public Class ShTaxSheetJobTests
                                            For Each name As String In {"uclFromOutputMonth", "uclToOutputMonth"}
                                                J02SwJobTests.TypeInto(screen.Controls.Find(name, True).Single().Controls.Find("txtTsukiAppoint", True).Single(), "4")
                                            Next
+                                           If choose IsNot Nothing Then choose(screen)
                                            BMenuJob.Press(screen, 9)
                                        End Sub))
             Finally
