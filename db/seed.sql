@@ -2016,13 +2016,27 @@ INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Gyo
   VALUES (N'0001', 1, 1, 5, 1, N'1', N'0', 25, 811, N'811', 1, N'zai01', N'2026-04-01');
 -- and its lines as every account's (above): on the account list (report 0), on the trial balance (reports 5 and 6, its
 -- profit-and-loss table, the debits and credits as the accounts' there), numbered by its code, and on report 14 in the
--- last cost slot above line 11 (10)
+-- last cost slot above line 11 (10); on the trial balance in breakdown 10, which 063 ZaiGtHokokushikiShisanhyoOutputEdit
+-- prints after the profit-and-loss table under the style's 製造原価報告書 title (AddSeizoGenkaPageList; the breakdown's
+-- output kind 1, below); and on the closing statements (reports 7 and 9, in the left column as their accounts') in their
+-- cost table 6, the one 032 ZaiKsCreateChukanKessanBusinessLogic prints as the 製造原価報告書 page (CreateSeizogenkaDs)
 INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
-SELECT N'0001', 1, C.ChohyoNumber, C.HyoKbn, CASE C.ChohyoNumber WHEN 14 THEN 10 ELSE 811 END, 0, N'0', N'P', N'0', N'0', N'0', C.HasseiHyogenKbn, N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01'
-  FROM (SELECT 0 AS ChohyoNumber, 3 AS HyoKbn, N'0' AS HasseiHyogenKbn UNION ALL SELECT 5, 3, N'1' UNION ALL SELECT 6, 3, N'1' UNION ALL SELECT 14, 1, N'0') AS C;
+SELECT N'0001', 1, C.ChohyoNumber, C.HyoKbn, CASE C.ChohyoNumber WHEN 14 THEN 10 ELSE 811 END, C.UchiwakeNumber, N'0', N'P', N'0', N'0', N'0', C.HasseiHyogenKbn, N'0', N'0', 1, C.HaichiKbn, 0, 0, 0, 1, N'zai01', N'2026-04-01'
+  FROM (SELECT 0 AS ChohyoNumber, 3 AS HyoKbn, N'0' AS HasseiHyogenKbn, 0 AS UchiwakeNumber, N'0' AS HaichiKbn UNION ALL SELECT 5, 3, N'1', 10, N'0' UNION ALL SELECT 6, 3, N'1', 10, N'0'
+        UNION ALL SELECT 14, 1, N'0', 0, N'0' UNION ALL SELECT 7, 6, N'0', 0, N'L' UNION ALL SELECT 9, 6, N'0', 0, N'L') AS C;
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT N'0001', 1, C.ChohyoNumber, C.HyoKbn, CASE C.ChohyoNumber WHEN 14 THEN 10 ELSE 811 END, N'1', N'0', 25, 811, N'811', 1, N'zai01', N'2026-04-01'
-  FROM (SELECT 0 AS ChohyoNumber, 3 AS HyoKbn UNION ALL SELECT 5, 3 UNION ALL SELECT 6, 3 UNION ALL SELECT 14, 1) AS C;
+  FROM (SELECT 0 AS ChohyoNumber, 3 AS HyoKbn UNION ALL SELECT 5, 3 UNION ALL SELECT 6, 3 UNION ALL SELECT 14, 1 UNION ALL SELECT 7, 6 UNION ALL SELECT 9, 6) AS C;
+-- the line of its total 当期製造原価 (15, into 売上原価): closing the statements' cost table 6, and in the profit-and-loss
+-- tables of the statements (reports 7 and 9, table 4; report 1, table 3, which 02-55, 02-60, 02-62 and 07-31 print before
+-- their cost page) between the cost accounts and 売上総利益, so that the lines printed there add up to it
+INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+SELECT N'0001', 1, C.ChohyoNumber, C.HyoKbn, C.Renban, 0, N'0', N'P', N'0', N'0', N'0', N'0', N'0', N'0', 1, C.HaichiKbn, 0, 0, 0, 1, N'zai01', N'2026-04-01'
+  FROM (SELECT 7 AS ChohyoNumber, 6 AS HyoKbn, 900 AS Renban, N'L' AS HaichiKbn UNION ALL SELECT 9, 6, 900, N'L' UNION ALL SELECT 7, 4, 650, N'L'
+        UNION ALL SELECT 9, 4, 650, N'L' UNION ALL SELECT 1, 3, 650, N'0') AS C;
+INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+SELECT N'0001', 1, C.ChohyoNumber, C.HyoKbn, C.Renban, N'1', N'1', 15, 15, N'15', 1, N'zai01', N'2026-04-01'
+  FROM (SELECT 7 AS ChohyoNumber, 6 AS HyoKbn, 900 AS Renban UNION ALL SELECT 9, 6, 900 UNION ALL SELECT 7, 4, 650 UNION ALL SELECT 9, 4, 650 UNION ALL SELECT 1, 3, 650) AS C;
 -- the e-Tax accounts of the CSV closing statements (M_ZaiEtaxKanjoKamoku, 032 ZaiKsCSVKessanshoBusinessLogic and 006
 -- frmZaiKsCSVKessanshoMappingInput): the plainest list for industry 10 (一般商工業, the mapping screen's combo), the
 -- balance sheet's categories A.., the income statement's D.., each headed by its InputNumber 0 row (the screen's tree root);
@@ -2055,8 +2069,8 @@ INSERT INTO M_ZaiChohyoName (JimushoID, ChohyoNumber, ChohyoName, LastUpdateUser
 -- The client's breakdowns of the trial balance (M_ZaiGokeiUchiwake), report 5 (報告式) and 6 (勘定式): one row per breakdown
 -- number 1 to 10, as 13-61's 内訳表題 (019 frmZaiSpUchiwakeTitleSettei: rows 1-9 by position, its Closing writes each back)
 -- and the trial-balance style's 内訳設定 (058 frmZaiFw2UchiwakeSettei.GetGokeiUchiwake: 1 to 10) read them; titles left for
--- the user to type, output kind 1 (表内, 063 ZaiGtHokokushikiShisanhyoOutputEdit OutputKbnHyonai). No seeded line names a
--- breakdown (UchiwakeNumber 0), so the printed trial balance is as before.
+-- the user to type, output kind 1 (表内, 063 ZaiGtHokokushikiShisanhyoOutputEdit OutputKbnHyonai). The seeded lines name
+-- no breakdown (UchiwakeNumber 0) but 811's, in breakdown 10 (the cost report, above).
 INSERT INTO M_ZaiGokeiUchiwake (JimushoID, NaibuID, ChohyoNumber, UchiwakeNumber, UchiwakeHyodai, KamokuTaikeiNaibuID, OutputKbn, LastUpdateUserID, LastUpdateTime)
 SELECT N'0001', 1, C.ChohyoNumber, U.UchiwakeNumber, N'', 1, N'1', N'zai01', N'2026-04-01'
   FROM (SELECT 5 AS ChohyoNumber UNION ALL SELECT 6) AS C

@@ -113,9 +113,20 @@ Public Class J02GtOutputJobTests
         Assert.Matches(New Regex("KariKingaku\(\d+\):\s+110,000"), result.Text)
     End Sub
 
+    ''' <summary>02-54 with the sale and an April materials purchase (材料仕入高 8,080 from 買掛金): the sale's amounts and the
+    ''' totals; 材料仕入高 under the cost report's title (the style's 製造原価報告書) after the income statement.</summary>
     <Fact>
     Public Sub TrialBalancePrintsAprilsAmounts()
-        Dim result = Print("mnuGtShisanhyoOutput", "ZaiGtHokokushikiShisanhyoOutputEditControl", "uclFromOutputMonthID uclToOutputMonthID")
+        Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                InsertMaterialsVoucher(con)
+                result = Print("mnuGtShisanhyoOutput", "ZaiGtHokokushikiShisanhyoOutputEditControl", "uclFromOutputMonthID uclToOutputMonthID")
+            Finally
+                DeleteMaterialsVoucher(con)
+            End Try
+        End Using
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
         Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
         Assert.Contains("110,000", result.Text)
@@ -124,16 +135,29 @@ Public Class J02GtOutputJobTests
         ' The voucher's tax on 仮受消費税's credit side.
         Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: 仮受消費税\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox KashikataHasseiGaku: 11,000"), result.Text)
         ' Its total lines: the assets total's debit side, the net assets and 負債純資産 (the sheet balances), the profit.
-        For Each total As String In {"資産\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox KarikataHasseiGaku: 121,000", "純資産\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 110,000",
-                                     "負債純資産\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 121,000", "当期純損益\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 110,000"}
+        For Each total As String In {"資産\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox KarikataHasseiGaku: 121,000", "純資産\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 101,920",
+                                     "負債純資産\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 121,000", "当期純損益\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 101,920"}
             Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: " & total), result.Text)
         Next
+        ' The cost report under its title, after the income statement's last line.
+        Assert.Matches(New Regex("KamokuName: 当期純損益\r?\n(?:.*\r?\n)*?.*\] TextBox txtTitleName: 製造原価報告書\r?\n(?:.*\r?\n)*?\s*\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: 材料仕入高\r?\n(?:\s*\[y=\s*\1 .*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 8,080\r?\n"), result.Text)
     End Sub
 
+    ''' <summary>02-56 with the sale and an April materials purchase (材料仕入高 8,080 from 買掛金): each account's balance under
+    ''' its table's headings; 材料仕入高 under the cost report's title after the income statement.</summary>
     <Fact>
     Public Sub WorksheetPrintsAprilsAmounts()
         Dim title As String = Nothing
-        Dim result = Print("mnuGtSeisanhyoOutput", "ZaiGtHokokushikiShisanhyoOutputEditControl", "uclFromOutputMonthID uclToOutputMonthID", Sub(screen) title = screen.Text)
+        Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                InsertMaterialsVoucher(con)
+                result = Print("mnuGtSeisanhyoOutput", "ZaiGtHokokushikiShisanhyoOutputEditControl", "uclFromOutputMonthID uclToOutputMonthID", Sub(screen) title = screen.Text)
+            Finally
+                DeleteMaterialsVoucher(con)
+            End Try
+        End Using
         Assert.Equal("精算表出力", title)
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
         Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
@@ -145,6 +169,8 @@ Public Class J02GtOutputJobTests
         Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: 売上高\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox ZengetsuZandaka: 110,000"), result.Text)
         Assert.DoesNotContain("TogetsuZandaka", result.Text)
         Assert.DoesNotContain("HasseiGaku", result.Text)
+        ' The cost report under its title, after the income statement's last line.
+        Assert.Matches(New Regex("KamokuName: 当期純損益\r?\n(?:.*\r?\n)*?.*\] TextBox txtTitleName: 製造原価報告書\r?\n(?:.*\r?\n)*?\s*\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: 材料仕入高\r?\n(?:\s*\[y=\s*\1 .*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox ZengetsuZandaka: 8,080\r?\n"), result.Text)
     End Sub
 
     ''' <summary>
@@ -187,7 +213,8 @@ Public Class J02GtOutputJobTests
     ''' <summary>02-55: the April voucher's sides on 売上高 and on the assets total 資産 (lines whose sides follow the output style);
     ''' with an April materials purchase (材料仕入高 8,080 from 買掛金) the cost report follows on a page of its own, the one page
     ''' whose header bears the cost report's title (the style's 製造原価報告書); so in 02-60 and 02-62. 当期製造原価 adds into 売上原価
-    ''' and so into the profit: the books balance (資産 = 負債純資産, 121,000) and no balance-error dialog shows.</summary>
+    ''' and so into the profit: the books balance (資産 = 負債純資産, 121,000) and no balance-error dialog shows. The income statement's
+    ''' page prints that total on its line before 売上総利益, the sale less it (101,920).</summary>
     <Theory>
     <InlineData("mnuGtNikiHikakuShisanhyoOutput", "ZaiGtNikiHikakuShisanhyoOutputEditControl")>
     <InlineData("mnuGtRengetsuSonnekiOutput", "ZaiGtRengetsuSonnekiOutputEditControl")>
@@ -223,7 +250,11 @@ Public Class J02GtOutputJobTests
             Assert.Matches(New Regex("TextBox KamokuName: 負債純資産\r?\n(?:.*\r?\n){3}.*TextBox Zandaka: 121,000\r?\n"), result.Text)
         End If
         Dim pages As String() = Regex.Split(result.Text, "=== Page ")
-        Assert.Matches("txtKomonsakiName: サンプル商事株式会社\r?\n", pages.Single(Function(page) page.Contains("KamokuName: 売上高")))
+        Dim income As String = pages.Single(Function(page) page.Contains("KamokuName: 売上高"))
+        Assert.Matches("txtKomonsakiName: サンプル商事株式会社\r?\n", income)
+        For Each line As String In {"当期製造原価\r?\n(?:\s*\[y=\s*\1 .*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox \w+: 8,080\r?\n", "売上総利益\r?\n(?:\s*\[y=\s*\1 .*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox \w+: 101,920\r?\n"}
+            Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] TextBox (?:Kamoku|Gokei)Name: " & line), income)
+        Next
         Assert.Contains("txtKomonsakiName: サンプル商事株式会社　製造原価報告書", pages.Single(Function(page) page.Contains("KamokuName: 材料仕入高")))
     End Sub
 
@@ -561,6 +592,18 @@ Public Class J02GtOutputJobTests
 
     Friend Shared Sub DeleteVoucher(ByVal con As SqlConnection)
         Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber)
+    End Sub
+
+    ''' <summary>An April materials purchase: 材料仕入高 (811, a manufacturing cost) 8,080 from 買掛金.</summary>
+    Private Shared Sub InsertMaterialsVoucher(ByVal con As SqlConnection)
+        Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
+                  "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
+                  "VALUES ('0001', 1, @p0, 0, '0', 905, @p1, 25, 0, 8080, 8080, 0, 0, '0', '0', 0, '2', 4, 0, 8080, 8080, 0, 0, '0', '0', 0, '2', 8080, N'J02材料', 0, 1)",
+             SerialNumber + 4, New Date(2026, 4, 15))
+    End Sub
+
+    Private Shared Sub DeleteMaterialsVoucher(ByVal con As SqlConnection)
+        Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber + 4)
     End Sub
 
     Friend Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)

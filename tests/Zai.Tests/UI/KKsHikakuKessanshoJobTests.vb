@@ -13,7 +13,9 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' the seed leaves to the client's creation or to the user: the client's closing statement and its 23 equity lines with
 ''' nothing entered (M_ZaiKessansho, M_ZaiKessanshoKabunushi, as 031 ZaiFw2CreateKomonsakiLogic makes them; the screen's
 ''' Load reads them) where the seed holds none, and the voucher; it puts all of it back at the end, and the statement rows
-''' the screen saves. 売掛金 prints on its seeded line of report 9.
+''' the screen saves. 売掛金 prints on its seeded line of report 9. With a May voucher of 材料仕入高 (811) 9,090 from 現金 the
+''' 比較製造原価報告書 page prints it and its total 当期製造原価 (report 9's cost table 6), and the income statement that total
+''' between the cost accounts and 売上総利益 (80,000 less 9,090).
 ''' </summary>
 <Collection("Database")>
 Public Class KKsHikakuKessanshoJobTests
@@ -58,9 +60,11 @@ Public Class KKsHikakuKessanshoJobTests
                 End If
                 Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 3, 80000, 5, 80000, 80000)",
                      Serial, New Date(2026, 5, 20))
+                Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 25, 9090, 1, 9090, 9090)",
+                     Serial + 1, New Date(2026, 5, 21))
                 job.Run("mnuKsHikakuKessanshoInput", Sub(screen) BMenuJob.Press(screen, 9))
             Finally
-                Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", Serial)
+                Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (@p0, @p1)", Serial, Serial + 1)
                 ' F9 saved the equity statement's figures the screen quoted from the voucher
                 M2KsKessanshoJobTests.ClearEquityAmounts(con)
                 For Each table As String In empty
@@ -79,6 +83,12 @@ Public Class KKsHikakuKessanshoJobTests
         Assert.Matches(New Regex(" KamokuName1: 売\s+掛\s+金\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" TokiZandaka: 80,000\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" ZenkihiZogengaku: 80,000\r?$", RegexOptions.Multiline), text)
+        ' The income statement: 当期製造原価 after the cost accounts, 売上総利益 the sale less it.
+        Assert.Matches(New Regex(" KamokuName1: 当\s+期\s+製\s+造\s+原\s+価\r?\n(?:(?!.* KamokuName1: ).*\r?\n)*?.* TokiZandaka: 9,090\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" KamokuName1: 売\s+上\s+総\s+利\s+益\r?\n(?:(?!.* KamokuName1: ).*\r?\n)*?.* TokiZandaka: 70,910\r?$", RegexOptions.Multiline), text)
+        ' The cost report's page, under its title: 材料仕入高.
+        Dim cost As String = Regex.Split(text, "=== Page ").Single(Function(page) Regex.IsMatch(page, " Title: 比\s*較\s*製\s*造\s*原\s*価\s*報\s*告\s*書\r?$", RegexOptions.Multiline))
+        Assert.Matches(New Regex(" KamokuName1: 材\s+料\s+仕\s+入\s+高\r?\n(?:(?!.* KamokuName1: ).*\r?\n)*?.* TokiZandaka: 9,090\r?$", RegexOptions.Multiline), cost)
     End Sub
 
     Private Shared Function Scalar(ByVal con As SqlConnection, ByVal sql As String) As Object

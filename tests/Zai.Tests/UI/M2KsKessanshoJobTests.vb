@@ -13,9 +13,11 @@ Imports Jalnorex.Ixvorio.Zai.Fw.UI
 ''' income statement print its figures on the seeded lines of their report (7, the seeded paper's); with a voucher of
 ''' 仮払消費税 (191, a consumption-tax element account) against 現金 the balance sheet prints that balance too; with one of
 ''' 現金 against 買掛金 (a liability, so the two-column sheet pads its shorter side with copies of its blank line) it prints
-''' the liability too, and the sheet's totals balance: 資産 126,000 against 負債純資産 126,000, 純資産 the year's profit
-''' of 110,000. F9 asks no 株主資本等変動計算書の金額が貸借対照表と一致しません for these vouchers alone: the equity statement
-''' quotes the year's net income (its line 当期純利益) and 繰越利益剰余金 at the year's end, 純資産合計 110,000; page 4
+''' the liability too; with one of 材料仕入高 (811, a manufacturing cost) against 買掛金 10,000 the 製造原価報告書 page
+''' prints it (the output dialog's 出力する) and the income statement its total 当期製造原価 between 仕入高 and 売上総利益
+''' (110,000 less 10,000); and the sheet's totals balance: 資産 126,000 against 負債純資産 126,000, 純資産 the year's profit
+''' of 100,000. F9 asks no 株主資本等変動計算書の金額が貸借対照表と一致しません for these vouchers alone: the equity statement
+''' quotes the year's net income (its line 当期純利益) and 繰越利益剰余金 at the year's end, 純資産合計 100,000; page 4
 ''' (役員等) prints its texts and the client's name.
 ''' </summary>
 <Collection("Database")>
@@ -54,6 +56,9 @@ Public Class M2KsKessanshoJobTests
                 J02GtOutputJobTests.Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
                                               "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
                                               "VALUES ('0001', 1, 99932, 0, '0', 932, @p0, 1, 0, 5000, 5000, 0, 0, '0', '0', 0, '2', 4, 0, 5000, 5000, 0, 0, '0', '0', 0, '2', 5000, N'M2買掛金', 0, 1)", New Date(2026, 4, 10))
+                J02GtOutputJobTests.Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
+                                              "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
+                                              "VALUES ('0001', 1, 99933, 0, '0', 933, @p0, 25, 0, 10000, 10000, 0, 0, '0', '0', 0, '2', 4, 0, 10000, 10000, 0, 0, '0', '0', 0, '2', 10000, N'M2材料', 0, 1)", New Date(2026, 4, 18))
                 job.Run("mnuKsKessanshoInput", Sub(screen)
                                                    Assert.Equal("決算書作成・出力", screen.Text)
                                                    BMenuJob.Press(screen, 9)
@@ -62,7 +67,7 @@ Public Class M2KsKessanshoJobTests
                                                End Sub)
             Finally
                 J02GtOutputJobTests.DeleteVoucher(con)
-                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (99931, 99932)")
+                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (99931, 99932, 99933)")
                 ClearEquityAmounts(con)
             End Try
         End Using
@@ -81,18 +86,24 @@ Public Class M2KsKessanshoJobTests
         Assert.Matches(New Regex(" KomonsakiName1: サンプル商事株式会社\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" KamokuName1: 普\s+通\s+預\s+金\r?\n(?:.*\r?\n)*?.* Kingaku: 121,000\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" KamokuName1: 仮\s+払\s+消\s+費\s+税\r?\n(?:.*\r?\n)*?.* Kingaku: 8,000\r?$", RegexOptions.Multiline), text)
-        Assert.Matches(New Regex(" KamokuName1: 買\s+掛\s+金\r?\n(?:.*\r?\n)*?.* Kingaku: 5,000\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" KamokuName1: 買\s+掛\s+金\r?\n(?:.*\r?\n)*?.* Kingaku: 15,000\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" KamokuNameL1: 売\s+上\s+高\r?\n(?:.*\r?\n)*?.* KingakuL: 110,000\r?$", RegexOptions.Multiline), text)
         ' The balance sheet's totals, each with its own amount (the next amount before another line's name).
         Assert.Matches(New Regex(" KamokuName1: 資\s+産\r?\n(?:(?!.* KamokuName1: ).*\r?\n)*?.* Kingaku: 126,000\r?$", RegexOptions.Multiline), text)
-        Assert.Matches(New Regex(" KamokuName1: 純\s+資\s+産\r?\n(?:(?!.* KamokuName1: ).*\r?\n)*?.* Kingaku: 110,000\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" KamokuName1: 純\s+資\s+産\r?\n(?:(?!.* KamokuName1: ).*\r?\n)*?.* Kingaku: 100,000\r?$", RegexOptions.Multiline), text)
         Assert.Matches(New Regex(" KamokuName1: 負\s+債\s+純\s+資\s+産\r?\n(?:(?!.* KamokuName1: ).*\r?\n)*?.* Kingaku: 126,000\r?$", RegexOptions.Multiline), text)
-        ' The income statement's profit lines.
-        Assert.Matches(New Regex(" KamokuNameL1: 営\s+業\s+損\s+益\r?\n(?:.*\r?\n)*?.* KingakuL: 110,000\r?$", RegexOptions.Multiline), text)
-        Assert.Matches(New Regex(" KamokuNameL1: 当\s+期\s+純\s+損\s+益\r?\n(?:.*\r?\n)*?.* KingakuL: 110,000\r?$", RegexOptions.Multiline), text)
+        ' The income statement's lines: the cost total 当期製造原価 after the cost accounts, which 売上総利益 takes off the sale, and the profit lines.
+        Assert.Matches(New Regex(" KamokuNameL1: 当\s+期\s+製\s+造\s+原\s+価\r?\n(?:(?!.* KamokuNameL1: ).*\r?\n)*?.* KingakuL: 10,000\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" KamokuNameL1: 売\s+上\s+総\s+利\s+益\r?\n(?:(?!.* KamokuNameL1: ).*\r?\n)*?.* KingakuL: 100,000\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" KamokuNameL1: 営\s+業\s+損\s+益\r?\n(?:.*\r?\n)*?.* KingakuL: 100,000\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" KamokuNameL1: 当\s+期\s+純\s+損\s+益\r?\n(?:.*\r?\n)*?.* KingakuL: 100,000\r?$", RegexOptions.Multiline), text)
+        ' The cost report's page, under its title: 材料仕入高 and its total.
+        Dim cost As String = Regex.Split(text, "=== Page ").Single(Function(page) Regex.IsMatch(page, " Title: 製\s+造\s+原\s+価\s+報\s+告\s+書\r?$", RegexOptions.Multiline))
+        Assert.Matches(New Regex(" KamokuNameL1: 材\s+料\s+仕\s+入\s+高\r?\n(?:(?!.* KamokuNameL1: ).*\r?\n)*?.* KingakuL: 10,000\r?$", RegexOptions.Multiline), cost)
+        Assert.Matches(New Regex(" KamokuNameL1: 当\s+期\s+製\s+造\s+原\s+価\r?\n(?:(?!.* KamokuNameL1: ).*\r?\n)*?.* KingakuL: 10,000\r?$", RegexOptions.Multiline), cost)
         ' The equity statement: the year's net income and the closing balance, each in 純資産合計.
-        Assert.Matches(New Regex(" KamokuNameS: 当期純利益\r?\n(?:.*\r?\n)*?.* JunShisanGokei: 110,000\r?$", RegexOptions.Multiline), text)
-        Assert.Matches(New Regex(" KamokuNameL: 当期末残高\r?\n(?:.*\r?\n)*?.* JunShisanGokei: 110,000\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" KamokuNameS: 当期純利益\r?\n(?:.*\r?\n)*?.* JunShisanGokei: 100,000\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" KamokuNameL: 当期末残高\r?\n(?:.*\r?\n)*?.* JunShisanGokei: 100,000\r?$", RegexOptions.Multiline), text)
         ' Page 4 (役員等).
         Assert.Matches(New Regex(" YakuinText1: 以上の通り提出します\r?\n(?:.*\r?\n)*?.* KomonsakiName: サンプル商事株式会社\r?$", RegexOptions.Multiline), text)
     End Sub
