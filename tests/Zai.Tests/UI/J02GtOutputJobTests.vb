@@ -114,7 +114,8 @@ Public Class J02GtOutputJobTests
     End Sub
 
     ''' <summary>02-54 with the sale and an April materials purchase (材料仕入高 8,080 from 買掛金): the sale's amounts and the
-    ''' totals; 材料仕入高 under the cost report's title (the style's 製造原価報告書) after the income statement.</summary>
+    ''' totals, 当期製造原価 on its line before 売上総利益; 材料仕入高 under the cost report's title (the style's 製造原価報告書)
+    ''' after the income statement.</summary>
     <Fact>
     Public Sub TrialBalancePrintsAprilsAmounts()
         Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
@@ -136,7 +137,8 @@ Public Class J02GtOutputJobTests
         Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: 仮受消費税\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox KashikataHasseiGaku: 11,000"), result.Text)
         ' Its total lines: the assets total's debit side, the net assets and 負債純資産 (the sheet balances), the profit.
         For Each total As String In {"資産\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox KarikataHasseiGaku: 121,000", "純資産\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 101,920",
-                                     "負債純資産\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 121,000", "当期純損益\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 101,920"}
+                                     "負債純資産\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 121,000", "当期純損益\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 101,920",
+                                     "当期製造原価\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 8,080", "売上総利益\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 101,920"}
             Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: " & total), result.Text)
         Next
         ' The cost report under its title, after the income statement's last line.
@@ -169,6 +171,7 @@ Public Class J02GtOutputJobTests
         Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: 売上高\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox ZengetsuZandaka: 110,000"), result.Text)
         Assert.DoesNotContain("TogetsuZandaka", result.Text)
         Assert.DoesNotContain("HasseiGaku", result.Text)
+        Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: 当期製造原価\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox ZengetsuZandaka: 8,080"), result.Text)
         ' The cost report under its title, after the income statement's last line.
         Assert.Matches(New Regex("KamokuName: 当期純損益\r?\n(?:.*\r?\n)*?.*\] TextBox txtTitleName: 製造原価報告書\r?\n(?:.*\r?\n)*?\s*\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: 材料仕入高\r?\n(?:\s*\[y=\s*\1 .*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox ZengetsuZandaka: 8,080\r?\n"), result.Text)
     End Sub
