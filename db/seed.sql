@@ -2039,15 +2039,17 @@ SELECT N'0001', 1, C.ChohyoNumber, C.HyoKbn, CASE C.ChohyoNumber WHEN 14 THEN 10
 -- the line of its total 当期製造原価 (15, into 売上原価): closing the statements' cost table 6, and in the profit-and-loss
 -- tables of the statements (reports 7 and 9, table 4; report 1, table 3, which 02-55, 02-60, 02-62 and 07-31 print before
 -- their cost page) and of the trial balance (reports 5 and 6, table 3, its debits and credits as the accounts' there) between
--- the cost accounts and 売上総利益, so that the lines printed there add up to it
+-- the cost accounts and 売上総利益, so that the lines printed there add up to it; and there, as on report 1's table 3, the line
+-- of total 24 販売費及び一般管理費 (790) between the expenses and 営業損益
 INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT N'0001', 1, C.ChohyoNumber, C.HyoKbn, C.Renban, 0, N'0', N'P', N'0', N'0', N'0', CASE WHEN C.ChohyoNumber IN (5, 6) THEN N'1' ELSE N'0' END, N'0', N'0', 1, C.HaichiKbn, 0, 0, 0, 1, N'zai01', N'2026-04-01'
   FROM (SELECT 7 AS ChohyoNumber, 6 AS HyoKbn, 900 AS Renban, N'L' AS HaichiKbn UNION ALL SELECT 9, 6, 900, N'L' UNION ALL SELECT 7, 4, 650, N'L'
-        UNION ALL SELECT 9, 4, 650, N'L' UNION ALL SELECT 1, 3, 650, N'0' UNION ALL SELECT 5, 3, 650, N'0' UNION ALL SELECT 6, 3, 650, N'0') AS C;
+        UNION ALL SELECT 9, 4, 650, N'L' UNION ALL SELECT 1, 3, 650, N'0' UNION ALL SELECT 5, 3, 650, N'0' UNION ALL SELECT 6, 3, 650, N'0'
+        UNION ALL SELECT 5, 3, 790, N'0' UNION ALL SELECT 6, 3, 790, N'0') AS C;
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
-SELECT N'0001', 1, C.ChohyoNumber, C.HyoKbn, C.Renban, N'1', N'1', 15, 15, N'15', 1, N'zai01', N'2026-04-01'
-  FROM (SELECT 7 AS ChohyoNumber, 6 AS HyoKbn, 900 AS Renban UNION ALL SELECT 9, 6, 900 UNION ALL SELECT 7, 4, 650 UNION ALL SELECT 9, 4, 650 UNION ALL SELECT 1, 3, 650
-        UNION ALL SELECT 5, 3, 650 UNION ALL SELECT 6, 3, 650) AS C;
+SELECT N'0001', 1, C.ChohyoNumber, C.HyoKbn, C.Renban, N'1', N'1', C.GokeiID, C.GokeiID, CAST(C.GokeiID AS nvarchar(20)), 1, N'zai01', N'2026-04-01'
+  FROM (SELECT 7 AS ChohyoNumber, 6 AS HyoKbn, 900 AS Renban, 15 AS GokeiID UNION ALL SELECT 9, 6, 900, 15 UNION ALL SELECT 7, 4, 650, 15 UNION ALL SELECT 9, 4, 650, 15
+        UNION ALL SELECT 1, 3, 650, 15 UNION ALL SELECT 5, 3, 650, 15 UNION ALL SELECT 6, 3, 650, 15 UNION ALL SELECT 5, 3, 790, 24 UNION ALL SELECT 6, 3, 790, 24) AS C;
 -- the e-Tax accounts of the CSV closing statements (M_ZaiEtaxKanjoKamoku, 032 ZaiKsCSVKessanshoBusinessLogic and 006
 -- frmZaiKsCSVKessanshoMappingInput): the plainest list for industry 10 (一般商工業, the mapping screen's combo), the
 -- balance sheet's categories A.., the income statement's D.., each headed by its InputNumber 0 row (the screen's tree root);

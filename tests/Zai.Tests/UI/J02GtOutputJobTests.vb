@@ -113,9 +113,9 @@ Public Class J02GtOutputJobTests
         Assert.Matches(New Regex("KariKingaku\(\d+\):\s+110,000"), result.Text)
     End Sub
 
-    ''' <summary>02-54 with the sale and an April materials purchase (材料仕入高 8,080 from 買掛金): the sale's amounts and the
-    ''' totals, 当期製造原価 on its line before 売上総利益; 材料仕入高 under the cost report's title (the style's 製造原価報告書)
-    ''' after the income statement.</summary>
+    ''' <summary>02-54 with the sale and April purchases (材料仕入高 8,080 and 支払手数料 20,000 from 買掛金): the sale's amounts
+    ''' and the totals, 当期製造原価 on its line before 売上総利益, 販売費及び一般管理費 on its line between the expenses and
+    ''' 営業損益; 材料仕入高 under the cost report's title (the style's 製造原価報告書) after the income statement.</summary>
     <Fact>
     Public Sub TrialBalancePrintsAprilsAmounts()
         Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
@@ -136,17 +136,20 @@ Public Class J02GtOutputJobTests
         ' The voucher's tax on 仮受消費税's credit side.
         Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: 仮受消費税\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox KashikataHasseiGaku: 11,000"), result.Text)
         ' Its total lines: the assets total's debit side, the net assets and 負債純資産 (the sheet balances), the profit.
-        For Each total As String In {"資産\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox KarikataHasseiGaku: 121,000", "純資産\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 101,920",
-                                     "負債純資産\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 121,000", "当期純損益\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 101,920",
+        For Each total As String In {"資産\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox KarikataHasseiGaku: 121,000", "純資産\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 81,920",
+                                     "負債純資産\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 121,000", "当期純損益\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 81,920",
                                      "当期製造原価\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 8,080", "売上総利益\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 101,920"}
             Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: " & total), result.Text)
         Next
+        ' The fee's total 販売費及び一般管理費 on its line after the expenses' last, 支払手数料, and before 営業損益.
+        Assert.Matches(New Regex("KamokuName: 支払手数料\r?\n(?:.*\r?\n)*?\s*\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: 販売費及び一般管理費\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 20,000\r?\n(?:.*\r?\n)*?.*\] TextBox KamokuName: 営業損益\r?\n"), result.Text)
         ' The cost report under its title, after the income statement's last line.
         Assert.Matches(New Regex("KamokuName: 当期純損益\r?\n(?:.*\r?\n)*?.*\] TextBox txtTitleName: 製造原価報告書\r?\n(?:.*\r?\n)*?\s*\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: 材料仕入高\r?\n(?:\s*\[y=\s*\1 .*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox TogetsuZandaka: 8,080\r?\n"), result.Text)
     End Sub
 
-    ''' <summary>02-56 with the sale and an April materials purchase (材料仕入高 8,080 from 買掛金): each account's balance under
-    ''' its table's headings; 材料仕入高 under the cost report's title after the income statement.</summary>
+    ''' <summary>02-56 with the sale and April purchases (材料仕入高 8,080 and 支払手数料 20,000 from 買掛金): each account's balance
+    ''' under its table's headings, 販売費及び一般管理費 on its line between the expenses and 営業損益; 材料仕入高 under the cost
+    ''' report's title after the income statement.</summary>
     <Fact>
     Public Sub WorksheetPrintsAprilsAmounts()
         Dim title As String = Nothing
@@ -172,6 +175,8 @@ Public Class J02GtOutputJobTests
         Assert.DoesNotContain("TogetsuZandaka", result.Text)
         Assert.DoesNotContain("HasseiGaku", result.Text)
         Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: 当期製造原価\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox ZengetsuZandaka: 8,080"), result.Text)
+        ' The fee's total 販売費及び一般管理費 on its line after the expenses' last, 支払手数料, and before 営業損益.
+        Assert.Matches(New Regex("KamokuName: 支払手数料\r?\n(?:.*\r?\n)*?\s*\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: 販売費及び一般管理費\r?\n(?:.*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox ZengetsuZandaka: 20,000\r?\n(?:.*\r?\n)*?.*\] TextBox KamokuName: 営業損益\r?\n"), result.Text)
         ' The cost report under its title, after the income statement's last line.
         Assert.Matches(New Regex("KamokuName: 当期純損益\r?\n(?:.*\r?\n)*?.*\] TextBox txtTitleName: 製造原価報告書\r?\n(?:.*\r?\n)*?\s*\[y=\s*([\d.]+) [^\]]*\] TextBox KamokuName: 材料仕入高\r?\n(?:\s*\[y=\s*\1 .*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox ZengetsuZandaka: 8,080\r?\n"), result.Text)
     End Sub
@@ -608,16 +613,19 @@ Public Class J02GtOutputJobTests
         Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber)
     End Sub
 
-    ''' <summary>An April materials purchase: 材料仕入高 (811, a manufacturing cost) 8,080 from 買掛金.</summary>
+    ''' <summary>April purchases from 買掛金: materials, 材料仕入高 (811, a manufacturing cost) 8,080; and a fee, 支払手数料 (741,
+    ''' under 販売費及び一般管理費) 20,000.</summary>
     Private Shared Sub InsertMaterialsVoucher(ByVal con As SqlConnection)
-        Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
-                  "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
-                  "VALUES ('0001', 1, @p0, 0, '0', 905, @p1, 25, 0, 8080, 8080, 0, 0, '0', '0', 0, '2', 4, 0, 8080, 8080, 0, 0, '0', '0', 0, '2', 8080, N'J02材料', 0, 1)",
-             SerialNumber + 4, New Date(2026, 4, 15))
+        For Each voucher In {(SerialNumber + 4, 25, 8080, "J02材料"), (SerialNumber + 5, 7, 20000, "J02手数料")}
+            Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
+                      "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
+                      "VALUES ('0001', 1, @p0, 0, '0', 905, @p1, @p2, 0, @p3, @p3, 0, 0, '0', '0', 0, '2', 4, 0, @p3, @p3, 0, 0, '0', '0', 0, '2', @p3, @p4, 0, 1)",
+                 voucher.Item1, New Date(2026, 4, 15), voucher.Item2, voucher.Item3, voucher.Item4)
+        Next
     End Sub
 
     Private Shared Sub DeleteMaterialsVoucher(ByVal con As SqlConnection)
-        Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber + 4)
+        Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (@p0, @p1)", SerialNumber + 4, SerialNumber + 5)
     End Sub
 
     Friend Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)
