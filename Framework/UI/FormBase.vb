@@ -140,12 +140,20 @@ Namespace Jalnorex.Ixvorio.Framework.UI
 
         ''' <summary>
         ''' 画面を閉じるときの検証。Mono の Form は閉じるとき(WM_CLOSE)ここですべての子コントロールを検証します。
-        ''' .NET Framework の Form と同じく、モードレスの画面はフォーカスのあるコントロールだけを検証し、
-        ''' モーダルの画面は検証しません(Load の中で閉じる画面は、まだ入力していない欄の検証で止まりません)
+        ''' .NET Framework の Form と同じく、モードレスの画面はフォーカスのあるコントロールとそれを含むコントロールだけを
+        ''' (内側から、AutoValidate が Disable でなければ)検証し、モーダルの画面は検証しません(Load の中で閉じる画面は、
+        ''' まだ入力していない欄の検証で止まりません)。Mono の Validate は何も検証しないため、フォーカスが移るときと同じ
+        ''' ContainerControl の ValidateControl(Validating、取り消されなければ Validated)で検証します
         ''' </summary>
         Public Overrides Function ValidateChildren() As Boolean
-            If Me.Modal Then Return True
-            Return Me.Validate(True)
+            If Me.Modal OrElse Me.AutoValidate = AutoValidate.Disable Then Return True
+            Dim validate As Reflection.MethodInfo = GetType(ContainerControl).GetMethod("ValidateControl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Dim c As Control = UIUtil.InnermostActiveControl(Me.ActiveControl)
+            While c IsNot Nothing AndAlso c IsNot Me
+                If c.CausesValidation AndAlso Not CBool(validate.Invoke(Me, New Object() {c})) Then Return False
+                c = c.Parent
+            End While
+            Return True
         End Function
 
         ''' <summary>FormController から画面が開かれた後に呼ばれます</summary>

@@ -78,6 +78,36 @@ Public Class BBmHaifuritsuInputJobTests
     End Sub
 
     ''' <summary>
+    ''' A code no common-cost department has (100), typed with Enter, is refused (its message, the field marked); 終了 (F12)
+    ''' with the code still in the field leaves the screen open, and with the field emptied (BackSpace) closes it.
+    ''' </summary>
+    <Fact>
+    Public Sub ARefusedCodeEmptiedLetsEndClose()
+        Dim marked As Boolean, keptOpen As Boolean, emptied As String = Nothing, closed As Boolean
+        Dim job As New BMenuJob(Function(f) False)
+        ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}},
+            Sub()
+                job.Run("mnuBmHaifuritsuInput", Sub(screen)
+                                                    Dim code As Control = screen.Controls.Find("uclBumonCode", True).Single()
+                                                    J02SwJobTests.Keyboard(screen, "100~")
+                                                    marked = DirectCast(code, IJalnorexErrorControl).IsError
+                                                    BMenuJob.Press(screen, 12)
+                                                    keptOpen = Not screen.IsDisposed AndAlso screen.Visible
+                                                    J02SwJobTests.Keyboard(screen, "<<<")
+                                                    emptied = code.Text
+                                                    BMenuJob.Press(screen, 12)
+                                                    closed = screen.IsDisposed OrElse Not screen.Visible
+                                                End Sub)
+            End Sub)
+        Assert.Empty(job.Errors)
+        Assert.Contains(job.Messages, Function(m) m.Contains("部門コードが正しくありません"))
+        Assert.True(marked)
+        Assert.True(keptOpen)
+        Assert.Equal("", emptied)
+        Assert.True(closed)
+    End Sub
+
+    ''' <summary>
     ''' 出力指示 (F9) on the rates the screen shows as 60.0 / 40.0 (stored as 0.6 / 0.4), then 印刷 (F9, PDF) in its dialog: the
     ''' list prints each rate as the screen reads it, in percent.
     ''' </summary>

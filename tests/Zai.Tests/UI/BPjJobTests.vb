@@ -79,8 +79,9 @@ Public Class BPjJobTests
                                                                 Dim code As Control = Find(Of Control)(screen, "uclProjectCode").Controls.Find("txtBumonCode", True).Single()
                                                                 code.Text = "B62"
                                                                 Validated(code)
-                                                                ' 811's 残高 clicked and the opening balance typed there
+                                                                ' 811's 残高 clicked (the focus leaves the code for the sheet) and the opening balance typed there
                                                                 Dim sheet = Find(Of JalnorexSheetEx)(screen, "shtProjectKamokuZandakaTsuki")
+                                                                BMenuJob.GridView(sheet).Focus()
                                                                 BMenuJob.Click(sheet, 4, 0)
                                                                 PMsPage01JobTests.TypeInto(sheet, 0, 4, "70000")
                                                                 tsukiShown = seen(sheet)
