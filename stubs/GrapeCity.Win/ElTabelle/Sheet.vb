@@ -626,7 +626,28 @@ Namespace GrapeCity.Win.ElTabelle
             If Not IsEditable(e.RowIndex, e.ColumnIndex) Then e.Cancel = True
             ' a check box cell is not typed into: its click (View_CellClick) sets its value, not the mark it shows
             If TypeOf EditorAt(e.RowIndex, e.ColumnIndex) Is Editors.CheckBoxEditor Then e.Cancel = True
-            If Not e.Cancel AndAlso Not OnEditBeginning(e.RowIndex, e.ColumnIndex) Then e.Cancel = True
+            If Not e.Cancel AndAlso Not m_KeptEditing AndAlso Not OnEditBeginning(e.RowIndex, e.ColumnIndex) Then e.Cancel = True
+        End Sub
+
+        ''' <summary>While a refused edit is taken up again (its edit, as the grid's, never ended: no EnterEdit)</summary>
+        Private m_KeptEditing As Boolean
+
+        ''' <summary>
+        ''' A handler refused the edit left (LeaveEdit's Cancel): its cell is made current again and edited, its text as
+        ''' typed (after the move that ended the edit, as a refused LeaveCell goes back)
+        ''' </summary>
+        Protected Sub KeepEditing(ByVal row As Integer, ByVal column As Integer)
+            If Not Me.IsHandleCreated Then Return
+            Me.BeginInvoke(New Action(Sub()
+                                          If IsDisposed Then Return
+                                          MoveTo(row, column)
+                                          m_KeptEditing = True
+                                          Try
+                                              View.BeginEdit(True)
+                                          Finally
+                                              m_KeptEditing = False
+                                          End Try
+                                      End Sub))
         End Sub
 
         Private Sub View_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles View.CellEndEdit
@@ -1463,6 +1484,7 @@ Namespace GrapeCity.Win.ElTabelle
         Protected Overrides Sub OnEditEnded(row As Integer, column As Integer)
             Dim e As New LeaveEditEventArgs() With {.Position = New Position(column, row)}
             LeaveEditing(row, column, Sub() RaiseEvent LeaveEdit(Me, e))
+            If e.Cancel Then KeepEditing(row, column)
             If e.NewPositionSet Then
                 ' a handler chose the cell to go to after the edit
                 Dim redirect As Position = e.NewPosition
@@ -2372,6 +2394,7 @@ Namespace GrapeCity.Win.ElTabelle
             Dim changed As MPosition? = m_Changed
             m_Changed = Nothing
             If changed.HasValue AndAlso Not e.Cancel Then RaiseEvent CellValueChanged(Me, New MCellValueChangedEventArgs(changed.Value))
+            If e.Cancel Then KeepEditing(row, column)
             If e.NewPositionSet Then
                 ' a handler chose the cell to go to after the edit
                 Dim redirect As MPosition = e.NewPosition
