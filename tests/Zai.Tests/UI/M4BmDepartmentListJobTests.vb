@@ -57,7 +57,8 @@ Public Class M4BmDepartmentListJobTests
     ''' <summary>
     ''' 05-32 / 05-33 from their menu buttons (offered with the client's department management on): a department's code,
     ''' name and reading typed into the list's first row are saved by 確認 as a department of the screen's kind, and the
-    ''' screen opened again lists it.
+    ''' screen opened again lists it. The code is typed first as one a department has (953) and Enter: refused with its
+    ''' message, the cursor stays in the code cell, and the code typed next there (954) is the one taken.
     ''' </summary>
     <Theory>
     <InlineData("mnuBmHaifusakiInput", "1")>
@@ -69,10 +70,15 @@ Public Class M4BmDepartmentListJobTests
         Dim departments As Object()() = New Object()() {New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}}
         Dim bumonKanri As Object() = ClientSettings.Switch(departments)
         Try
+            Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, 99441, '953', N'M4既存', '', '0', '0', '0', '0', 1)")
             job.Run(menuID, Sub(screen)
                                 Dim sheet = DirectCast(screen.Controls.Find("dgdBumonInfo", True).Single(), JalnorexMultiRowSheetEx)
                                 Dim view As DataGridView = sheet.Controls.OfType(Of DataGridView)().Single()
-                                For Each typed In {New With {.Column = 0, .Text = "M43"}, New With {.Column = 1, .Text = "M4入力部門"}, New With {.Column = 2, .Text = "M4ﾆｭｳﾘｮｸ"}}
+                                sheet.ActivePosition = New GrapeCity.Win.ElTabelle.MPosition(0, 0, 0)
+                                sheet.Focus()
+                                Application.DoEvents()
+                                J02SwJobTests.Keyboard(DirectCast(screen, Form), "953~954~")
+                                For Each typed In {New With {.Column = 1, .Text = "M4入力部門"}, New With {.Column = 2, .Text = "M4ﾆｭｳﾘｮｸ"}}
                                     sheet.ActivePosition = New GrapeCity.Win.ElTabelle.MPosition(0, typed.Column, 0)
                                     sheet.EditState = True
                                     view.EditingControl.Text = typed.Text
@@ -84,14 +90,15 @@ Public Class M4BmDepartmentListJobTests
                                 Dim again = DirectCast(job.Open(menuID).Controls.Find("dgdBumonInfo", True).Single(), JalnorexMultiRowSheetEx)
                                 shownAgain = again(0, 0, 0).Text & " " & again(0, 1, 0).Text
                             End Sub)
-            stored = Db.Scalar("SELECT KyotsuhiBumon FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonCode = 'M43'")
+            stored = Db.Scalar("SELECT KyotsuhiBumon FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonCode = '954'")
         Finally
-            Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonCode = 'M43'")
+            Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonCode IN ('953', '954')")
             ClientSettings.Restore(departments, bumonKanri)
         End Try
         Assert.Empty(job.Errors)
+        Assert.Contains(job.Messages, Function(m) m.Contains("部門コードが重複しています"))
         Assert.Equal(kind, CStr(stored))
-        Assert.Equal("M43 M4入力部門", shownAgain)
+        Assert.Equal("954 M4入力部門", shownAgain)
     End Sub
 
     ''' <summary>
