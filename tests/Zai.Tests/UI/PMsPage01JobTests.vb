@@ -178,6 +178,45 @@ Public Class PMsPage01JobTests
     End Sub
 
     ''' <summary>
+    ''' 01-32 by the keys: 131 typed into the head-search box and Enter take the cursor to 131's code cell; 111 typed over
+    ''' it and Enter: 勘定科目コードが重複しています。 (answered), and the cursor stays in that cell with its edit open, the
+    ''' row as it was (131 普通預金); Escape leaves the edit and Enter goes on with 131 kept, without an error.
+    ''' </summary>
+    <Fact>
+    Public Sub DuplicateCodeKeepsTheCellInEdit()
+        Dim row As Integer = -1, after As String = Nothing, editing As Boolean, leftWith As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuMsKanjoKamokuInput", Sub(screen)
+                                             For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(g) TypeOf g Is JalnorexGuideForm2).ToList()
+                                                 f.Close()
+                                             Next
+                                             Dim sheet = DirectCast(screen.Controls.Find("shtKanjoKamoku", True).Single(), Sheet)
+                                             Dim view As DataGridView = BMenuJob.GridView(sheet)
+                                             BMenuJob.Type(screen.Controls.Find("uclAtamaDashiKamokuCode", True).Single().Controls.Find("txtKamokuCode", True).Single(), "131")
+                                             J02SwJobTests.Keyboard(screen, "~")
+                                             row = sheet.ActivePosition.Row
+                                             J02SwJobTests.Keyboard(screen, "111~")
+                                             after = sheet.ActivePosition.Column & " " & sheet(1, row).Text & " " & sheet(2, row).Text
+                                             editing = view.IsCurrentCellInEditMode
+                                             Dim focused As Control = FtScreen.All(screen).Last(Function(c) c.Focused)
+                                             Dim escape As Message = Message.Create(focused.Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero)
+                                             If focused.PreProcessControlMessage(escape) <> PreProcessControlState.MessageProcessed Then
+                                                 GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(focused, New Object() {escape})
+                                             End If
+                                             Application.DoEvents()
+                                             J02SwJobTests.Keyboard(screen, "~")
+                                             leftWith = sheet.ActivePosition.Column & " " & sheet(1, row).Text & " " & sheet(2, row).Text
+                                         End Sub)
+        Assert.Empty(job.Errors)
+        Assert.Equal(1, row)
+        Assert.Single(job.Messages, Function(m) m.Contains("勘定科目コードが重複しています。"))
+        Assert.DoesNotContain(job.Messages, Function(m) m.Contains("エラー"))
+        Assert.Equal("1 131 普通預金", after)
+        Assert.True(editing, "the refused code cell's edit was left")
+        Assert.Equal("2 131 普通預金", leftWith)
+    End Sub
+
+    ''' <summary>
     ''' 01-34: a summary typed for an account on the association page, then 次へ: the next page opens and the summary is
     ''' stored; reopened from the menu, the account shows it and the screen closes without a word (its empty tax kind read
     ''' as no tax kind).
