@@ -1177,9 +1177,12 @@ Namespace GrapeCity.Win.ElTabelle
                 Dim first As Point = MergedFirst(value.Row, value.Column) : value = New Position(first.X, first.Y)
                 ' a move the caller makes while the user is in the grid leaves the cell as the user's own move does
                 ' (LeaveCell, which may refuse it), where its handlers take in what was typed
-                If ContainsFocus AndAlso Not m_InLeaveCell AndAlso (value.Row <> CurrentRow OrElse value.Column <> CurrentColumn) _
+                Dim moved As Boolean = value.Row <> CurrentRow OrElse value.Column <> CurrentColumn
+                If ContainsFocus AndAlso Not m_InLeaveCell AndAlso moved _
                     AndAlso Not OnGridLeaveCell(CurrentRow, CurrentColumn, value.Row, value.Column) Then Return
                 MoveTo(value.Row, value.Column)
+                ' the cell made current is entered (EnteredCell), as one the user moves to (003's 頭出し: its 科目コード cell keeps its code before an edit)
+                If moved AndAlso View.CurrentCell IsNot Nothing AndAlso View.CurrentCell.RowIndex = value.Row AndAlso View.CurrentCell.ColumnIndex = value.Column Then OnGridEnteredCell(value.Row, value.Column)
             End Set
         End Property
 
