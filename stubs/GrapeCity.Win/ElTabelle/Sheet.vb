@@ -1182,7 +1182,7 @@ Namespace GrapeCity.Win.ElTabelle
                     AndAlso Not OnGridLeaveCell(CurrentRow, CurrentColumn, value.Row, value.Column) Then Return
                 MoveTo(value.Row, value.Column)
                 ' the cell made current is entered (EnteredCell), as one the user moves to (003's 頭出し: its 科目コード cell keeps its code before an edit)
-                If moved AndAlso View.CurrentCell IsNot Nothing AndAlso View.CurrentCell.RowIndex = value.Row AndAlso View.CurrentCell.ColumnIndex = value.Column Then OnGridEnteredCell(value.Row, value.Column)
+                If moved AndAlso Not m_InLeaveCell AndAlso View.CurrentCell IsNot Nothing AndAlso View.CurrentCell.RowIndex = value.Row AndAlso View.CurrentCell.ColumnIndex = value.Column Then OnGridEnteredCell(value.Row, value.Column)
             End Set
         End Property
 
