@@ -48,11 +48,11 @@ Namespace UI
 
         ''' <summary>
         ''' 02-53 with an account code of no account typed into the first 除外科目 box and Enter: one 科目コードが正しくありません。
-        ''' for the one Enter, and the box keeps the code for typing over.
+        ''' for the one Enter (before the close, which validates the box again), and the box keeps the code for typing over.
         ''' </summary>
         <Fact>
         Public Sub AWrongAccountCodeAndEnterSayItOnce()
-            Dim kept As String = Nothing
+            Dim kept As String = Nothing, said As Integer
             Dim job As New BMenuJob(Function(f) False)
             job.Run("mnuGtHojoMotochoOutput", Sub(screen)
                                                   Dim box As Control = screen.Controls.Find("uclKamokuHojoCode1", True).Single().Controls.Find("txtKamokuCode", True).OfType(Of Jalnorex.Ixvorio.Framework.UI.JalnorexTextEditor)().Single()
@@ -61,9 +61,10 @@ Namespace UI
                                                   J02SwJobTests.Keyboard(screen, "999~")
                                                   Application.DoEvents()
                                                   kept = box.Text
+                                                  said = job.Messages.Where(Function(m) m.Contains("科目コードが正しくありません。")).Count()
                                               End Sub)
             Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
-            Assert.Equal(1, job.Messages.Where(Function(m) m.Contains("科目コードが正しくありません。")).Count())
+            Assert.Equal(1, said)
             Assert.Equal("999", kept)
         End Sub
 
