@@ -714,6 +714,21 @@ INSERT INTO M_ZaiKoteihiHiritsu (JimushoID, NaibuID, KamokuCode, HyojiName, KiKb
 INSERT INTO M_ZaiKoteihiHiritsu (JimushoID, NaibuID, KamokuCode, HyojiName, KiKbn, KoteihiHiritsu, KamokuNaibuID, ShiyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 741, N'支払手数料', N'4', 0, 7, N'1', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKoteihiHiritsu (JimushoID, NaibuID, KamokuCode, HyojiName, KiKbn, KoteihiHiritsu, KamokuNaibuID, ShiyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 611, N'仕入高', N'5', 0, 6, N'1', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiKoteihiHiritsu (JimushoID, NaibuID, KamokuCode, HyojiName, KiKbn, KoteihiHiritsu, KamokuNaibuID, ShiyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 741, N'支払手数料', N'5', 0, 7, N'1', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKoteihiHiritsu (JimushoID, NaibuID, KamokuCode, HyojiName, KiKbn, KoteihiHiritsu, KamokuNaibuID, ShiyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 721, N'給料手当', N'1', 0, 37, N'1', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKoteihiHiritsu (JimushoID, NaibuID, KamokuCode, HyojiName, KiKbn, KoteihiHiritsu, KamokuNaibuID, ShiyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 731, N'接待交際費', N'1', 0, 38, N'1', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKoteihiHiritsu (JimushoID, NaibuID, KamokuCode, HyojiName, KiKbn, KoteihiHiritsu, KamokuNaibuID, ShiyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 811, N'材料仕入高', N'1', 0, 25, N'1', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKoteihiHiritsu (JimushoID, NaibuID, KamokuCode, HyojiName, KiKbn, KoteihiHiritsu, KamokuNaibuID, ShiyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 721, N'給料手当', N'2', 0, 37, N'1', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKoteihiHiritsu (JimushoID, NaibuID, KamokuCode, HyojiName, KiKbn, KoteihiHiritsu, KamokuNaibuID, ShiyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 731, N'接待交際費', N'2', 0, 38, N'1', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKoteihiHiritsu (JimushoID, NaibuID, KamokuCode, HyojiName, KiKbn, KoteihiHiritsu, KamokuNaibuID, ShiyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 811, N'材料仕入高', N'2', 0, 25, N'1', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKoteihiHiritsu (JimushoID, NaibuID, KamokuCode, HyojiName, KiKbn, KoteihiHiritsu, KamokuNaibuID, ShiyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 721, N'給料手当', N'3', 0, 37, N'1', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKoteihiHiritsu (JimushoID, NaibuID, KamokuCode, HyojiName, KiKbn, KoteihiHiritsu, KamokuNaibuID, ShiyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 731, N'接待交際費', N'3', 0, 38, N'1', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKoteihiHiritsu (JimushoID, NaibuID, KamokuCode, HyojiName, KiKbn, KoteihiHiritsu, KamokuNaibuID, ShiyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 811, N'材料仕入高', N'3', 0, 25, N'1', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKoteihiHiritsu (JimushoID, NaibuID, KamokuCode, HyojiName, KiKbn, KoteihiHiritsu, KamokuNaibuID, ShiyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 721, N'給料手当', N'4', 0, 37, N'1', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKoteihiHiritsu (JimushoID, NaibuID, KamokuCode, HyojiName, KiKbn, KoteihiHiritsu, KamokuNaibuID, ShiyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 731, N'接待交際費', N'4', 0, 38, N'1', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKoteihiHiritsu (JimushoID, NaibuID, KamokuCode, HyojiName, KiKbn, KoteihiHiritsu, KamokuNaibuID, ShiyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 811, N'材料仕入高', N'4', 0, 25, N'1', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKoteihiHiritsu (JimushoID, NaibuID, KamokuCode, HyojiName, KiKbn, KoteihiHiritsu, KamokuNaibuID, ShiyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 721, N'給料手当', N'5', 0, 37, N'1', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKoteihiHiritsu (JimushoID, NaibuID, KamokuCode, HyojiName, KiKbn, KoteihiHiritsu, KamokuNaibuID, ShiyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 731, N'接待交際費', N'5', 0, 38, N'1', N'zai01', N'2026-04-01');
+INSERT INTO M_ZaiKoteihiHiritsu (JimushoID, NaibuID, KamokuCode, HyojiName, KiKbn, KoteihiHiritsu, KamokuNaibuID, ShiyoKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, 811, N'材料仕入高', N'5', 0, 25, N'1', N'zai01', N'2026-04-01');
 
 -- the client's journal input settings (083 journal screens read row 0): every field plain input, "0" as the settings
 -- screens write it (083 frmZaiSwFurikaeDenpyoInputSettei.2.vb:410-415), no automatic voucher numbering; but the
@@ -1685,16 +1700,17 @@ SELECT N'0001', 1, 13, 1, L.Renban, N'1', L.Kbn, L.ID, L.Code, CAST(L.Code AS nv
         UNION ALL SELECT 53, N'1', 29, 29) AS L;
 -- the lines of the five-period summary B/S and P/L (report number 11, 026 ZaiKbYoyakuGokiBSPLOutputCreateLogic, 06-41's
 -- 要約5期B/S及びP/L; its table 1, lines 1-48 each printed with its name, 075 ZaiKbYoyakuGokiBSPLOutputEdit): the lines of the
--- trial balance (report 5) in their order, numbered from 1 as the form's 48 lines are: each seeded account but 999 in code
--- order, 資産 after the assets, 負債, 純資産 and 負債純資産 after the liabilities, 売上総利益 after the cost accounts, 営業損益
--- after 給料手当, 接待交際費 and 支払手数料, then 材料仕入高, 経常損益 and 当期純損益; each quotes its account or total by id
--- (L.Kbn '0' an account, '1' a total), as 141, 211, 621, 631 and 811 are seeded further down
+-- trial balance (report 5) in their order, numbered from 1 as the form's 48 lines are: each seeded account but 999 and 811 in
+-- code order, 資産 after the assets, 負債, 純資産 and 負債純資産 after the liabilities, and the P/L as report 1's table 3 has
+-- it: 当期製造原価 and 売上総利益 after the cost accounts, 販売費及び一般管理費 and 営業損益 after 給料手当, 接待交際費 and
+-- 支払手数料, then 経常損益 and 当期純損益; each quotes its account or total by id (L.Kbn '0' an account, '1' a total), as
+-- 141, 211, 621 and 631 are seeded further down
 INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT N'0001', 1, 11, 1, L.Renban, 0, N'0', N'P', N'0', N'0', N'0', N'0', N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01'
   FROM (SELECT 1 AS Renban UNION ALL SELECT 2 UNION ALL SELECT 3 UNION ALL SELECT 4 UNION ALL SELECT 5 UNION ALL SELECT 6 UNION ALL SELECT 7
         UNION ALL SELECT 8 UNION ALL SELECT 9 UNION ALL SELECT 10 UNION ALL SELECT 11 UNION ALL SELECT 12 UNION ALL SELECT 13 UNION ALL SELECT 14
         UNION ALL SELECT 15 UNION ALL SELECT 16 UNION ALL SELECT 17 UNION ALL SELECT 18 UNION ALL SELECT 19 UNION ALL SELECT 20 UNION ALL SELECT 21
-        UNION ALL SELECT 22 UNION ALL SELECT 23 UNION ALL SELECT 24 UNION ALL SELECT 25 UNION ALL SELECT 26 UNION ALL SELECT 27) AS L;
+        UNION ALL SELECT 22 UNION ALL SELECT 23 UNION ALL SELECT 24 UNION ALL SELECT 25 UNION ALL SELECT 26 UNION ALL SELECT 27 UNION ALL SELECT 28) AS L;
 INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
 SELECT N'0001', 1, 11, 1, L.Renban, N'1', L.Kbn, L.ID, L.Code, CAST(L.Code AS nvarchar(20)), 1, N'zai01', N'2026-04-01'
   FROM (SELECT 1 AS Renban, N'0' AS Kbn, 1 AS ID, 111 AS Code UNION ALL SELECT 2, N'0', 2, 131 UNION ALL SELECT 3, N'0', 3, 135
@@ -1702,8 +1718,9 @@ SELECT N'0001', 1, 11, 1, L.Renban, N'1', L.Kbn, L.ID, L.Code, CAST(L.Code AS nv
         UNION ALL SELECT 8, N'0', 24, 211 UNION ALL SELECT 9, N'1', 12, 12 UNION ALL SELECT 10, N'0', 4, 311 UNION ALL SELECT 11, N'0', 11, 341
         UNION ALL SELECT 12, N'0', 13, 351 UNION ALL SELECT 13, N'1', 18, 18 UNION ALL SELECT 14, N'1', 26, 26 UNION ALL SELECT 15, N'1', 19, 19
         UNION ALL SELECT 16, N'0', 5, 511 UNION ALL SELECT 17, N'0', 6, 611 UNION ALL SELECT 18, N'0', 22, 621 UNION ALL SELECT 19, N'0', 23, 631
-        UNION ALL SELECT 20, N'1', 25, 25 UNION ALL SELECT 21, N'0', 37, 721 UNION ALL SELECT 22, N'0', 38, 731 UNION ALL SELECT 23, N'0', 7, 741
-        UNION ALL SELECT 24, N'1', 27, 27 UNION ALL SELECT 25, N'0', 25, 811 UNION ALL SELECT 26, N'1', 28, 28 UNION ALL SELECT 27, N'1', 29, 29) AS L;
+        UNION ALL SELECT 20, N'1', 15, 15 UNION ALL SELECT 21, N'1', 25, 25 UNION ALL SELECT 22, N'0', 37, 721 UNION ALL SELECT 23, N'0', 38, 731
+        UNION ALL SELECT 24, N'0', 7, 741 UNION ALL SELECT 25, N'1', 24, 24 UNION ALL SELECT 26, N'1', 27, 27 UNION ALL SELECT 27, N'1', 28, 28
+        UNION ALL SELECT 28, N'1', 29, 29) AS L;
 -- the client's ten confirmation marks, unnamed: a new client has them (the mark screen, 003 frmZaiMsKakuninMarkInput
 -- GetData, names the rows it loaded; the journal screens' mark list skips the unnamed ones)
 INSERT INTO M_ZaiKakuninMark (JimushoID, NaibuID, KakuninMarkName, KakuninMarkNaibuID, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', 1, N'', 1, N'zai01', N'2026-04-01');

@@ -143,14 +143,27 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         ''' .NET Framework の Form と同じく、モードレスの画面はフォーカスのあるコントロールとそれを含むコントロールだけを
         ''' (内側から、AutoValidate が Disable でなければ)検証し、モーダルの画面は検証しません(Load の中で閉じる画面は、
         ''' まだ入力していない欄の検証で止まりません)。Mono の Validate は何も検証しないため、フォーカスが移るときと同じ
-        ''' ContainerControl の ValidateControl(Validating、取り消されなければ Validated)で検証します
+        ''' ContainerControl の ValidateControl(Validating、取り消されなければ Validated)で検証します(ValidateActiveControl)
         ''' </summary>
         Public Overrides Function ValidateChildren() As Boolean
             If Me.Modal OrElse Me.AutoValidate = AutoValidate.Disable Then Return True
+            Return ValidateActiveControl(Me)
+        End Function
+
+        ''' <summary>
+        ''' フォーカスのあるコントロールとそれを含むコントロールを(内側から)検証します。.NET Framework の Validate と同じく、
+        ''' モーダルの画面も検証します(Mono の Validate は何も検証せず True を返します)
+        ''' </summary>
+        Public Shadows Function Validate() As Boolean
+            Return ValidateActiveControl(Me)
+        End Function
+
+        ''' <summary>container の中でフォーカスのあるコントロールから container の手前までを ValidateControl で検証します</summary>
+        Friend Shared Function ValidateActiveControl(ByVal container As ContainerControl) As Boolean
             Dim validate As Reflection.MethodInfo = GetType(ContainerControl).GetMethod("ValidateControl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            Dim c As Control = UIUtil.InnermostActiveControl(Me.ActiveControl)
-            While c IsNot Nothing AndAlso c IsNot Me
-                If c.CausesValidation AndAlso Not CBool(validate.Invoke(Me, New Object() {c})) Then Return False
+            Dim c As Control = UIUtil.InnermostActiveControl(container.ActiveControl)
+            While c IsNot Nothing AndAlso c IsNot container
+                If c.CausesValidation AndAlso Not CBool(validate.Invoke(container, New Object() {c})) Then Return False
                 c = c.Parent
             End While
             Return True

@@ -127,6 +127,11 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             RaiseEvent Click_btnBaseMoveNext()
         End Sub
 
+        ''' <summary>フォーカスのあるコントロールとそれを含むコントロールを(内側から、このページの手前まで)検証します(FormBase.Validate と同じ)</summary>
+        Public Shadows Function Validate() As Boolean
+            Return FormBase.ValidateActiveControl(Me)
+        End Function
+
         Friend Sub DoAfterSelect()
             PageAfterSelect()
         End Sub

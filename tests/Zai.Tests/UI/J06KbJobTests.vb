@@ -9,9 +9,9 @@ Imports Jalnorex.Ixvorio.Framework.UI
 Public Class J06KbJobTests
 
     ''' <summary>
-    ''' 06-31 固定費比率: the list shows the client's expense accounts (仕入高 611, 支払手数料 741) with their ratios; the
-    ''' account code 741 typed into 科目コード takes the cursor to its current-term ratio, 40 typed there and 確認 saves it,
-    ''' and the screen opened again shows it.
+    ''' 06-31 固定費比率: the list shows the client's expense accounts (仕入高 611, 給料手当 721, 接待交際費 731, 支払手数料 741,
+    ''' 材料仕入高 811) with their ratios; the account code 741 typed into 科目コード takes the cursor to its current-term ratio,
+    ''' 40 typed there and 確認 saves it, and the screen opened again shows it.
     ''' </summary>
     <Fact>
     Public Sub FixedCostRatioTypedIsSavedAndShownAgain()
@@ -47,10 +47,57 @@ Public Class J06KbJobTests
             End Using
         End Try
         Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
-        Assert.Equal({"611 仕入高", "741 支払手数料"}, listed)
+        Assert.Equal({"611 仕入高", "721 給料手当", "731 接待交際費", "741 支払手数料", "811 材料仕入高"}, listed)
         Assert.Equal("741 column 2", cursorAt)
         Assert.Equal(40D, stored)
         Assert.Equal("40", shownAgain)
+    End Sub
+
+    ''' <summary>
+    ''' 06-31 with a salary of July (7/25 給料手当 721 / 普通預金 131, 25,000): 721 typed into 科目コード takes the cursor to
+    ''' its row, 100 typed there and 確認 save it; 06-51 比較損益分岐点図, July and F9, F10, PDF and F9 print the salary as
+    ''' 固定費, of the month and cumulative (721 was not listed: 給料手当 counted as wholly variable, 固定費 0).
+    ''' </summary>
+    <Fact>
+    Public Sub SalariesWhollyFixedIn0631AreTheFixedCostOf0651()
+        Dim cursorAt As String = Nothing
+        Dim reports As String() = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiKb2GraphPrint" Then Return False
+                                    DirectCast(f.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                    BMenuJob.Press(f, 9)
+                                    Return False
+                                End Function)
+        Try
+            Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 8800731, 0, '0', @p0, 37, 25000, 2, 25000, 25000)", New Date(2026, 7, 25))
+            job.Run("mnuKbKoteihiHiritsuInput", Sub(screen)
+                                                     Dim sheet = DirectCast(screen.Controls.Find("dgdKoteihiHiritsuInfo", True).Single(), JalnorexMultiRowSheetEx)
+                                                     J02SwJobTests.TypeInto(screen.Controls.Find("uclAtamadashiKamokuCode", True).Single(), "721")
+                                                     screen.Controls.Find("optCursorIdoSettei0", True).Single().Focus()
+                                                     Application.DoEvents()
+                                                     Dim at = sheet.ActivePosition
+                                                     cursorAt = sheet(at.MRow, 0, 0).Text & " column " & at.Column
+                                                     sheet(at.MRow, at.Column, at.Row).Value = 100
+                                                     DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                                     Application.DoEvents()
+                                                     reports = Printed.Reports("ZaiKbHikakuSonnekiBunkitenOutputEdit", Sub()
+                                                                                                                             Dim graph As Form = job.Open("mnuKb2HikakuSonnekiBunkiten")
+                                                                                                                             DirectCast(graph.Controls.Find("uclShiteiTsuki", True).Single(), Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor).Value = 7
+                                                                                                                             BMenuJob.Press(graph, 9)
+                                                                                                                             BMenuJob.Press(graph, 10)
+                                                                                                                         End Sub)
+                                                 End Sub)
+        Finally
+            Db.Exec("UPDATE M_ZaiKoteihiHiritsu SET KoteihiHiritsu = 0 WHERE JimushoID = '0001' AND NaibuID = 1")
+            Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 8800731")
+        End Try
+        ' The report logs that the chart image is no metafile (Mono's GDI+ writes none) and prints it as it is.
+        Dim errors = job.Errors.Where(Function(x) Not x.Contains("チャートイメージ補正エラー")).ToList()
+        Assert.True(errors.Count = 0, String.Join(Environment.NewLine, errors))
+        Assert.Equal("721 column 2", cursorAt)
+        Dim text As String = Assert.Single(reports)
+        Assert.Matches("Komento2#02: +25,000\r?\n", text)
+        Assert.Matches("Komento4#04: +25,000\r?\n", text)
     End Sub
 
     ''' <summary>
@@ -289,19 +336,29 @@ Public Class J06KbJobTests
     End Sub
 
     ''' <summary>
-    ''' 06-41 with 要約5期B/S及びP/L ticked on 出力様式 (F6, the list's eighth check box, 閉じる): April typed, PDF chosen, F9
-    ''' prints it after the cover with the typed sale (110 thousand yen) on its 売上高 line in the current period's column (its
-    ''' lines are report 11's, the trial balance's in its order): the balance sheet's 資産 (line 9, 96: 121 with the tax less an
-    ''' April salary), the salary (25) on its 給料手当 line (21) and the income statement's 当期純損益 (27, 85) too. The output
-    ''' style and the salary are put back after.
+    ''' 06-41 with 要約5期B/S及びP/L ticked on 出力様式 (F6, the list's eighth check box, 閉じる): September typed, PDF chosen,
+    ''' F9 prints it after the cover, its lines report 11's (the trial balance's B/S, the P/L as report 1's table 3 has it), in
+    ''' the current period's column: after the April sale (110 thousand yen, 121 with the tax), an April fee 20, May purchases
+    ''' 30, June materials (811) 10, a July salary 25 and a September sale 130, all through the deposit, the balance sheet's 資産
+    ''' (line 9) 166, and 売上高 240, 仕入高 30, 当期製造原価 10, 売上総利益 200, 給料手当 25, 支払手数料 20, 販売費及び一般管理費
+    ''' 45, 営業損益, 経常損益 and 当期純損益 155 on lines 16 to 28, no 材料仕入高 line. The output style and vouchers are put back after.
     ''' </summary>
     <Fact>
     Public Sub FivePeriodSummaryTickedOnTheStyleIsPrinted()
         Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
-        Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 99647, 0, '0', @p0, (SELECT KamokuNaibuID FROM M_ZaiKanjoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuCode = 721), 25000, 2, 25000, 25000)", New Date(2026, 4, 25))
+        For Each v In {(99647, 4, 12, 741, 131, 20000), (99648, 5, 20, 611, 131, 30000), (99649, 6, 15, 811, 131, 10000), (99650, 7, 25, 721, 131, 25000), (99651, 9, 10, 131, 511, 130000)}
+            Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, " &
+                    "(SELECT KamokuNaibuID FROM M_ZaiKanjoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuCode = @p2), @p4, (SELECT KamokuNaibuID FROM M_ZaiKanjoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuCode = @p3), @p4, @p4)",
+                    v.Item1, New Date(2026, v.Item2, v.Item3), v.Item4, v.Item5, v.Item6)
+        Next
         Try
             result = J02GtOutputJobTests.Print("mnuKbKeieiBunsekiOutput", "ZaiKbKeieiBunsekiOutputEdit", "uclFromOutputMonth uclToOutputMonth",
-                                               Sub(screen) BMenuJob.Press(screen, 6),
+                                               Sub(screen)
+                                                   For Each month As String In {"uclFromOutputMonth", "uclToOutputMonth"}
+                                                       DirectCast(screen.Controls.Find(month, True).Single(), Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor).Value = 9
+                                                   Next
+                                                   BMenuJob.Press(screen, 6)
+                                               End Sub,
                                                Function(f)
                                                    If f.Name <> "frmZaiFw2PrintStyleInput" Then Return False
                                                    BMenuJob.Click(f.Controls.Find("shtKeieiBunsekiOutputList", True).Single(), 1, 7)
@@ -310,19 +367,20 @@ Public Class J06KbJobTests
                                                End Function)
         Finally
             PMsPage01JobTests.Exec("UPDATE M_ZaiOutputStyle SET KbYoyaku5kiOutputKbn = NULL WHERE JimushoID = '0001' AND NaibuID = 1")
-            Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99647")
+            Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber BETWEEN 99647 AND 99651")
         End Try
         Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
         Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
         Assert.Contains("Form ZaiKbYoyakuGokiBSPL", result.Text)
-        Assert.Matches("KamokuName\(16\):\s+売上高", result.Text)
-        Assert.Matches("Kingaku5\(16\):\s+110", result.Text)
-        Assert.Matches("KamokuName\(9\):\s+資産", result.Text)
-        Assert.Matches("Kingaku5\(9\):\s+96", result.Text)
-        Assert.Matches("KamokuName\(21\):\s+給料手当", result.Text)
-        Assert.Matches("Kingaku5\(21\):\s+25\r?\n", result.Text)
-        Assert.Matches("KamokuName\(27\):\s+当期純損益", result.Text)
-        Assert.Matches("Kingaku5\(27\):\s+85", result.Text)
+        Dim page As String = result.Text.Substring(result.Text.IndexOf("Form ZaiKbYoyakuGokiBSPL"))
+        Assert.Matches("KamokuName\(9\):\s+資産", page)
+        Assert.Matches("Kingaku5\(9\):\s+166\r?\n", page)
+        For Each line In {(16, "売上高", 240), (17, "仕入高", 30), (20, "当期製造原価", 10), (21, "売上総利益", 200), (22, "給料手当", 25), (24, "支払手数料", 20),
+                          (25, "販売費及び一般管理費", 45), (26, "営業損益", 155), (27, "経常損益", 155), (28, "当期純損益", 155)}
+            Assert.Matches(String.Format("KamokuName\({0}\):\s+{1}\r?\n", line.Item1, line.Item2), page)
+            Assert.Matches(String.Format("Kingaku5\({0}\):\s+{1}\r?\n", line.Item1, line.Item3), page)
+        Next
+        Assert.DoesNotContain("材料仕入高", page)
     End Sub
 
     ''' <summary>
@@ -366,6 +424,25 @@ Public Class J06KbJobTests
         Finally
             IO.File.Delete(book)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' 06-45 with 0 typed in 出力月 and F9 pressed in the field: the month box says 月の範囲が正しくありません。, the screen
+    ''' stays open, and no book is asked for or written.
+    ''' </summary>
+    <Fact>
+    Public Sub LocalBenchmarkWithMonthZeroSaysTheRangeAndWritesNothing()
+        Dim open As Boolean, said As String() = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuKbLocalBenchmark", Sub(screen)
+                                           J02SwJobTests.TypeInto(screen.Controls.Find("uclOutputMonth", True).Single().Controls.Find("txtTsukiAppoint", True).Single(), "0")
+                                           U2AcrossScreensTests.KeyToFocused(screen, Keys.F9)
+                                           open = screen.Visible AndAlso Not screen.IsDisposed
+                                           said = job.Messages.ToArray()
+                                       End Sub)
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal({"月の範囲が正しくありません。"}, said.Select(Function(m) If(m.Contains("月の範囲が正しくありません。"), "月の範囲が正しくありません。", m)).ToArray())
+        Assert.True(open)
     End Sub
 
 End Class
