@@ -41,6 +41,11 @@ Partial Public Class frmZaiSpChohyobetsuSettei
         sheet.Columns(1).Width = 430
         sheet.Columns(2).Caption = "括弧"
         sheet.Columns(2).Width = 36
+        ' the name and its brackets are set through 詳細 (KakkoSettei), not typed
+        sheet.Protect = True
+        For column As Integer = 0 To 2
+            sheet.Columns(column).Lock = True
+        Next
         sheet.Columns(3).Caption = "詳細設定"
         sheet.Columns(3).Width = 86
         sheet.Columns(3).Editor = New ButtonEditor() With {.Caption = "詳細"}

@@ -61,6 +61,10 @@ Namespace Jalnorex.Ixvorio.Framework.UI
     Public Class JalnorexRadioButton
         Inherits System.Windows.Forms.RadioButton
 
+        Shared Sub New()
+            Application.AddMessageFilter(New TabKey())
+        End Sub
+
         Public Sub New()
             MyBase.New()
             DrawCaptionAsWindows(Me)
@@ -74,6 +78,28 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Dim flags As Reflection.FieldInfo = GetType(ButtonBase).GetField("text_format_flags", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             If flags IsNot Nothing Then flags.SetValue(button, CType(flags.GetValue(button), TextFormatFlags) And Not TextFormatFlags.TextBoxControl)
         End Sub
+
+        ''' <summary>
+        ''' Entered not by a press on the button (whose release clicks it) and not by the Tab key (the screen's first focus, Enter,
+        ''' the arrows, Focus()), the button is clicked, as .NET's RadioButton.OnEnter does; Mono's only checks it when none of
+        ''' its group is, so the screens' Click handlers of the option focused on load never ran (13-61's 設定: 表示しない, whose
+        ''' handler sets the columns an erased account is found by). A button down elsewhere counts as none: Mono's grid clicks
+        ''' a cell (opening 設定's screen) on the press, .NET's on the release. Mono has no GetKeyState: TabKey keeps the Tab
+        ''' key's state from the messages.
+        ''' </summary>
+        Protected Overrides Sub OnEnter(e As EventArgs)
+            If (Control.MouseButtons = System.Windows.Forms.MouseButtons.None OrElse Not ClientRectangle.Contains(PointToClient(Control.MousePosition))) AndAlso Not TabKey.Down Then OnClick(e)
+            MyBase.OnEnter(e)
+        End Sub
+
+        Private Class TabKey
+            Implements IMessageFilter
+            Friend Shared Down As Boolean
+            Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+                If (m.Msg = &H100 OrElse m.Msg = &H101) AndAlso m.WParam.ToInt32() = Keys.Tab Then Down = (m.Msg = &H100)
+                Return False
+            End Function
+        End Class
 
         ''' <summary>A click takes the focus, as on Windows, also on the button already checked (so the screen's keys reach it again)</summary>
         Protected Overrides Sub OnMouseDown(e As MouseEventArgs)

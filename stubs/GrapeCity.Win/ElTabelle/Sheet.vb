@@ -59,9 +59,21 @@ Namespace GrapeCity.Win.ElTabelle
                 If GridCell.IsListKey(keyData) AndAlso DirectCast(Parent, GridBase).OpenList() Then Return True
                 Return MyBase.ProcessCmdKey(msg, keyData)
             End Function
-            ''' <summary>Mono hands a key to the cell's editing box and then to the view: a key of an open list is the list's alone</summary>
+            ''' <summary>Mono hands a key to the cell's editing box and then to the view: a key of an open list is the list's alone; Escape cancels the edit</summary>
             Protected Overrides Function ProcessDataGridViewKey(e As KeyEventArgs) As Boolean
                 If TypeOf EditingControl Is ListEditBox AndAlso DirectCast(EditingControl, ListEditBox).ListKey(e.KeyData) Then Return True
+                If e.KeyData = Keys.Escape AndAlso IsCurrentCellInEditMode Then
+                    ' Escape cancels the edit as .NET's view does (Mono's CancelEdit raises no CellEndEdit and leaves the
+                    ' focus on the editing box it removes): the cell takes its value from before the edit back, the view
+                    ' takes the focus back, the edit ends (LeaveEdit)
+                    Dim cell As DataGridViewCell = CurrentCell
+                    Dim focused As Boolean = EditingControl.ContainsFocus
+                    DirectCast(Parent, GridBase).TakeBackBeforeEdit(cell.RowIndex, cell.ColumnIndex)
+                    CancelEdit()
+                    If focused Then Focus()
+                    OnCellEndEdit(New DataGridViewCellEventArgs(cell.ColumnIndex, cell.RowIndex))
+                    Return True
+                End If
                 Return MyBase.ProcessDataGridViewKey(e)
             End Function
             Protected Overrides Sub OnHandleCreated(e As EventArgs)
@@ -520,6 +532,14 @@ Namespace GrapeCity.Win.ElTabelle
 
         ''' <summary>The cell an edit commits into, as it was before (Nothing before the first commit of an edit)</summary>
         Protected BeforeEdit As Cell
+        ''' <summary>That cell as it was before the edit last left (a refused edit kept open goes on from it)</summary>
+        Private m_LeftBeforeEdit As Cell
+
+        ''' <summary>The edited cell takes its value from before the edit back (Escape)</summary>
+        Private Sub TakeBackBeforeEdit(ByVal row As Integer, ByVal column As Integer)
+            If BeforeEdit IsNot Nothing AndAlso BeforeEdit.GridRow = row AndAlso BeforeEdit.GridColumn = column Then FindCell(row, column)?.TakeValue(BeforeEdit)
+            BeforeEdit = Nothing
+        End Sub
 
         ''' <summary>The edited cell while its edit is left (LeaveEdit): the value typed, which the sheet's cell takes when a
         ''' handler validates the edit or after the event; and that cell</summary>
@@ -537,6 +557,7 @@ Namespace GrapeCity.Win.ElTabelle
                 Edited = cell.Copy() : m_EditedCell = cell
                 cell.TakeValue(BeforeEdit)
             End If
+            m_LeftBeforeEdit = BeforeEdit
             BeforeEdit = Nothing
             Try
                 raise()
@@ -584,7 +605,8 @@ Namespace GrapeCity.Win.ElTabelle
                     c.Value = d
                 End If
             Else
-                c.Value = s
+                ' an emptied cell holds no value, as one never typed into
+                c.Value = If(s = "", Nothing, s)
             End If
             StoringEdit = False
             OnCellEdited(e.RowIndex, e.ColumnIndex)
@@ -638,12 +660,15 @@ Namespace GrapeCity.Win.ElTabelle
         ''' </summary>
         Protected Sub KeepEditing(ByVal row As Integer, ByVal column As Integer)
             If Not Me.IsHandleCreated Then Return
+            Dim before As Cell = m_LeftBeforeEdit
             Me.BeginInvoke(New Action(Sub()
                                           If IsDisposed Then Return
                                           MoveTo(row, column)
                                           m_KeptEditing = True
                                           Try
                                               View.BeginEdit(True)
+                                              ' the edit goes on from the cell's value before it (which Escape gives back)
+                                              If View.IsCurrentCellInEditMode Then BeforeEdit = before
                                           Finally
                                               m_KeptEditing = False
                                           End Try

@@ -450,7 +450,7 @@ Public Class J02SwJobTests
 
     ''' <summary>
     ''' Keys from the keyboard to the control that has the focus, as the message loop hands them on: digits as typed
-    ''' characters, "~" as Enter, "v" as the Down arrow, "<" as BackSpace. Returns the names of the fields that took the digits, in turn.
+    ''' characters, "~" as Enter, "v" as the Down arrow, "<" as BackSpace, "^" as Escape. Returns the names of the fields that took the digits, in turn.
     ''' </summary>
     Friend Shared Function Keyboard(form As Form, keys As String) As String
         Dim took As New List(Of String)()
@@ -458,14 +458,14 @@ Public Class J02SwJobTests
         For Each ch As Char In keys
             Dim focused As Control = FocusedIn(form)
             If focused Is Nothing Then Continue For
-            Dim key As New IntPtr(If(ch = "~"c, Windows.Forms.Keys.Enter, If(ch = "v"c, Windows.Forms.Keys.Down, If(ch = "<"c, Windows.Forms.Keys.Back, Windows.Forms.Keys.D0 + AscW(ch) - AscW("0"c)))))
+            Dim key As New IntPtr(If(ch = "~"c, Windows.Forms.Keys.Enter, If(ch = "v"c, Windows.Forms.Keys.Down, If(ch = "<"c, Windows.Forms.Keys.Back, If(ch = "^"c, Windows.Forms.Keys.Escape, Windows.Forms.Keys.D0 + AscW(ch) - AscW("0"c))))))
             Dim down As Message = Message.Create(focused.Handle, &H100, key, IntPtr.Zero)
             If focused.PreProcessControlMessage(down) <> PreProcessControlState.MessageProcessed Then
                 wndProc.Invoke(focused, New Object() {down})
-                Dim typed As Message = Message.Create(focused.Handle, &H102, New IntPtr(If(ch = "~"c, 13, If(ch = "<"c, 8, AscW(ch)))), IntPtr.Zero)
+                Dim typed As Message = Message.Create(focused.Handle, &H102, New IntPtr(If(ch = "~"c, 13, If(ch = "<"c, 8, If(ch = "^"c, 27, AscW(ch))))), IntPtr.Zero)
                 If ch <> "v"c AndAlso focused.PreProcessControlMessage(typed) <> PreProcessControlState.MessageProcessed Then wndProc.Invoke(focused, New Object() {typed})
                 wndProc.Invoke(focused, New Object() {Message.Create(focused.Handle, &H101, key, IntPtr.Zero)})
-                If ch <> "~"c AndAlso ch <> "v"c AndAlso ch <> "<"c Then
+                If ch <> "~"c AndAlso ch <> "v"c AndAlso ch <> "<"c AndAlso ch <> "^"c Then
                     Dim field As Control = focused
                     While Not (TypeOf field.Parent Is Form OrElse field.Parent.Name.StartsWith("pnl"))
                         field = field.Parent

@@ -171,6 +171,68 @@ Public Class M4SpShosaiOutputSetteiJobTests
     End Sub
 
     ''' <summary>
+    ''' 13-61, 試算表's 設定, its 普通預金 line: 5 typed into the line's 科目名称 is not taken (the name is set through 詳細);
+    ''' 136 typed with Return into the line's blank second account cell is added and stored (確認); 13-61 opened again, 設定's
+    ''' 136 typed over and erased with BackSpace, Return moves on without a message, and 確認 stores the line: 設定 again
+    ''' shows it with 131 only (the option 表示しない, focused on load, is clicked as on Windows: its handler sets the columns
+    ''' a stored account is found by).
+    ''' </summary>
+    <Fact>
+    Public Sub AnAccountErasedFromALineIsRemoved()
+        Dim named As String = Nothing, added As String = Nothing, moved As String = Nothing, shown As String = Nothing, row As Integer = -1, opened As Integer = 0
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiSpChohyobetsuSettei" Then Return False
+                                    Dim sheet As JalnorexSheetEx = DirectCast(f.Controls.Find("shtChohyoInyoKamoku0", True).Single(), JalnorexSheetEx)
+                                    opened += 1
+                                    If opened < 3 Then
+                                        If row < 0 Then row = Enumerable.Range(0, sheet.MaxRows).First(Function(r) sheet(4, r).Text = "131")
+                                        Dim view As DataGridView = BMenuJob.GridView(sheet)
+                                        For Each typed As String() In If(opened = 1, {({"1", "5"}), ({"5", "136~"})}, {({"5", "1<~"})})
+                                            MouseClick(view, view.GetCellDisplayRectangle(CInt(typed(0)), row, False))
+                                            Dim keyboard As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.ContainsFocus)
+                                            If keyboard IsNot Nothing Then J02SwJobTests.Keyboard(keyboard, typed(1))
+                                            If typed(1) = "5" Then named = sheet(1, row).Text
+                                            If typed(1) = "136~" Then added = sheet(5, row).Text
+                                        Next
+                                        If opened = 2 Then moved = sheet.ActivePosition.Column & " " & sheet(4, row).Text & " " & sheet(5, row).Text
+                                        BMenuJob.Press(f, 10)
+                                        DirectCast(f.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                    Else
+                                        shown = sheet(1, row).Text & " " & sheet(4, row).Text & " " & sheet(5, row).Text
+                                        f.Close()
+                                    End If
+                                    Return True
+                                End Function)
+        Dim before As Object() = Nothing
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            before = Read(con)
+        End Using
+        Try
+            job.Run("mnuSpShosaiOutputSetteiInput", Sub(screen)
+                                                       BMenuJob.Click(screen.Controls.Find("shtChohyoBetuSetteiInfo", True).Single(), 2, 1)
+                                                       screen.Close()
+                                                       Dim again As Form = job.Open("mnuSpShosaiOutputSetteiInput")
+                                                       If again Is Nothing Then Return
+                                                       Dim list As Control = again.Controls.Find("shtChohyoBetuSetteiInfo", True).Single()
+                                                       BMenuJob.Click(list, 2, 1)
+                                                       BMenuJob.Click(list, 2, 1)
+                                                   End Sub)
+        Finally
+            Db.Exec("DELETE FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 5 AND HyoKbn = 1 AND GyoRenban = 131 AND InyoKamokuNaibuID <> 2")
+            Using con As SqlConnection = Connection.Create("Pap05DB")
+                con.Open()
+                Restore(con, before)
+            End Using
+        End Try
+        Assert.True(job.Errors.Count = 0 AndAlso job.Messages.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+        Assert.Equal("普通預金", named)
+        Assert.Equal("136", added)
+        Assert.Equal("6 131 ", moved)
+        Assert.Equal("普通預金 131 ", shown)
+    End Sub
+
+    ''' <summary>
     ''' 13-61, 決算書's 設定, tab 3.損益計算書: the 詳細 button of the line of 741 opens the line's details; 下線 太線 chosen, 確認へ
     ''' (F10) and 確認 store it without an error: the report's lines then hold a line underlined 太線 ('2') more. The
     ''' stored underlines are put back at the end.

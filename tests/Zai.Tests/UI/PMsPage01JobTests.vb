@@ -180,11 +180,12 @@ Public Class PMsPage01JobTests
     ''' <summary>
     ''' 01-32 by the keys: 131 typed into the head-search box and Enter take the cursor to 131's code cell; 111 typed over
     ''' it and Enter: 勘定科目コードが重複しています。 (answered), and the cursor stays in that cell with its edit open, the
-    ''' row as it was (131 普通預金); Escape leaves the edit and Enter goes on with 131 kept, without an error.
+    ''' row as it was (131 普通預金); Escape leaves the edit with 131 kept, Enter moves the cursor on and 終了 (F12) closes
+    ''' the screen, without an error.
     ''' </summary>
     <Fact>
     Public Sub DuplicateCodeKeepsTheCellInEdit()
-        Dim row As Integer = -1, after As String = Nothing, editing As Boolean, leftWith As String = Nothing
+        Dim row As Integer = -1, after As String = Nothing, editing As Boolean, escaped As String = Nothing, leftWith As String = Nothing, closed As Boolean
         Dim job As New BMenuJob(Function(f) False)
         job.Run("mnuMsKanjoKamokuInput", Sub(screen)
                                              For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(g) TypeOf g Is JalnorexGuideForm2).ToList()
@@ -198,14 +199,12 @@ Public Class PMsPage01JobTests
                                              J02SwJobTests.Keyboard(screen, "111~")
                                              after = sheet.ActivePosition.Column & " " & sheet(1, row).Text & " " & sheet(2, row).Text
                                              editing = view.IsCurrentCellInEditMode
-                                             Dim focused As Control = FtScreen.All(screen).Last(Function(c) c.Focused)
-                                             Dim escape As Message = Message.Create(focused.Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero)
-                                             If focused.PreProcessControlMessage(escape) <> PreProcessControlState.MessageProcessed Then
-                                                 GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(focused, New Object() {escape})
-                                             End If
-                                             Application.DoEvents()
+                                             J02SwJobTests.Keyboard(screen, "^")
+                                             escaped = sheet.ActivePosition.Column & " " & sheet(1, row).Text & " " & view.IsCurrentCellInEditMode
                                              J02SwJobTests.Keyboard(screen, "~")
                                              leftWith = sheet.ActivePosition.Column & " " & sheet(1, row).Text & " " & sheet(2, row).Text
+                                             U2AcrossScreensTests.KeyToFocused(screen, Keys.F12)
+                                             closed = screen.IsDisposed
                                          End Sub)
         Assert.Empty(job.Errors)
         Assert.Equal(1, row)
@@ -213,7 +212,9 @@ Public Class PMsPage01JobTests
         Assert.DoesNotContain(job.Messages, Function(m) m.Contains("エラー"))
         Assert.Equal("1 131 普通預金", after)
         Assert.True(editing, "the refused code cell's edit was left")
+        Assert.Equal("1 131 False", escaped)
         Assert.Equal("2 131 普通預金", leftWith)
+        Assert.True(closed, "終了 (F12) left the screen open")
     End Sub
 
     ''' <summary>
