@@ -158,12 +158,14 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Return ValidateActiveControl(Me)
         End Function
 
+        ''' <summary>Mono の ContainerControl の ValidateControl(フォーカスが移るときの検証)</summary>
+        Private Shared ReadOnly ValidateControlMethod As Reflection.MethodInfo = GetType(ContainerControl).GetMethod("ValidateControl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
         ''' <summary>container の中でフォーカスのあるコントロールから container の手前までを ValidateControl で検証します</summary>
         Friend Shared Function ValidateActiveControl(ByVal container As ContainerControl) As Boolean
-            Dim validate As Reflection.MethodInfo = GetType(ContainerControl).GetMethod("ValidateControl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             Dim c As Control = UIUtil.InnermostActiveControl(container.ActiveControl)
             While c IsNot Nothing AndAlso c IsNot container
-                If c.CausesValidation AndAlso Not CBool(validate.Invoke(container, New Object() {c})) Then Return False
+                If c.CausesValidation AndAlso Not CBool(ValidateControlMethod.Invoke(container, New Object() {c})) Then Return False
                 c = c.Parent
             End While
             Return True
