@@ -120,14 +120,24 @@ Public MustInherit Class frmZaiKb2GraphBase
 
 #Region "データの元: 二期比較損益計算書・二期比較貸借対照表の行"
 
+    ''' <summary>製造原価報告書の表区分(046 ZaiGtNikiHikakuSonnekiOutputCreateLogic の HyoKbnSeizo)</summary>
+    Private Const HyoKbnSeizo As Integer = 5
+
     ''' <summary>
-    ''' 二期比較損益計算書(046)の月ごとの明細(月数 from～to、決算仕訳を含むなら 1、円)。列: KamokuName、当月・累計の
+    ''' 二期比較損益計算書(046)の月ごとの明細の損益計算書の行(月数 from～to、決算仕訳を含むなら 1、円。明細が後に続ける
+    ''' 製造原価報告書の行(HyoKbn 5)は除きます: その合計は当期製造原価の行)。列: KamokuName、当月・累計の
     ''' 当期(Toki)・前期(Zen)の金額(Kingaku)と構成比(Koseihi)、増減(Zogen)、前期比(Hiritsu)。データがなければ空。
     ''' </summary>
     Protected Function SonnekiMonths(ByVal tsukisuFrom As Integer, ByVal tsukisuTo As Integer, ByVal kessanShiwake As Boolean) As List(Of DataTable)
         Dim result = New Jalnorex.Ixvorio.Zai.Gt.UI.ServiceGateway.ZaiGtNikiHikakuSonnekiOutputCreateLogicGW().CreateReportData(Me.UserContext, tsukisuFrom, tsukisuTo, If(kessanShiwake, 1, 0), 0)
         If result.NikiHikakuSonnekiMeisaiDs Is Nothing Then Return New List(Of DataTable)()
-        Return result.NikiHikakuSonnekiMeisaiDs.Select(Function(d) DirectCast(d.C_ZaiNikiHikakuSonnekiMeisai, DataTable)).ToList()
+        Dim months As List(Of DataTable) = result.NikiHikakuSonnekiMeisaiDs.Select(Function(d) DirectCast(d.C_ZaiNikiHikakuSonnekiMeisai, DataTable)).ToList()
+        For Each month As DataTable In months
+            For Each row As DataRow In month.Select("HyoKbn = " & HyoKbnSeizo)
+                month.Rows.Remove(row)
+            Next
+        Next
+        Return months
     End Function
 
     ''' <summary>二期比較貸借対照表(046)の月の明細。列: KamokuName、TokiKingaku・TokiKoseihi、ZenZanKingaku・ZenZanKoseihi、ZenkihiZogen、Hiritsu</summary>

@@ -2024,7 +2024,7 @@ INSERT INTO M_ZaiChohyoHyoKbn (JimushoID, ChohyoNumber, HyoKbn, HyoKbnName, Last
        (N'0001', 10, N'4', N'負債', N'zai01', N'2026-04-01'),
        (N'0001', 12, N'1', N'限界利益推移表', N'zai01', N'2026-04-01'),
        (N'0001', 14, N'1', N'部門別業績評価表', N'zai01', N'2026-04-01');
--- Report 12's lines, empty: 13-61 puts a user's accounts on a line and makes none (frmZaiSpChohyobetsuSettei.5.vb
+-- Report 12's lines: 13-61 puts a user's accounts on a line and makes none (frmZaiSpChohyobetsuSettei.5.vb
 -- SetNaibuZaiChohyoInyoKamokuData copies the line's keys; with no line, Index was outside the bounds of the array). Its
 -- logic (026 ZaiKbRengetsuGenkaiRiekiOutputCreateLogic, ZaiKbGokiHikakuGenkaiRiekiOutputCreateLogic) fixes the slots 1-46:
 -- 2-10 variable costs, from 13 the fixed ones, the others as they occur; it works out 11, 12, 18, 22, 34, 35, 38 and 40-46
@@ -2035,6 +2035,16 @@ SELECT N'0001', 1, 12, 1, T.D * 10 + O.D, 0, N'0', N'P', N'0', N'0', N'0', N'0',
  CROSS JOIN (SELECT 0 AS D UNION ALL SELECT 1 UNION ALL SELECT 2 UNION ALL SELECT 3 UNION ALL SELECT 4 UNION ALL SELECT 5 UNION ALL SELECT 6
              UNION ALL SELECT 7 UNION ALL SELECT 8 UNION ALL SELECT 9) AS O
  WHERE T.D * 10 + O.D BETWEEN 1 AND 39 AND T.D * 10 + O.D NOT IN (11, 12, 18, 22, 34, 35, 38);
+-- and the profit-and-loss cost accounts on them, each once on each side in code order, as the logic reads a line's
+-- account (SetKamokuKingakuData): its variable part (Hendohi, the rest of 06-31's fixed-cost ratio) on lines 2-10, its
+-- fixed part (Koteihi) on 13-29 and 33: 仕入高 611, 給料手当 721, 接待交際費 731, 支払手数料 741 and 材料仕入高 811 on 2-6;
+-- 611 on 13, the line before the selling and administrative expenses, 721, 731 and 741 on 14-16 (the logic totals them as
+-- line 18), 811 on 23
+INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
+SELECT N'0001', 1, 12, 1, L.Renban, N'1', N'0', L.ID, L.Code, CAST(L.Code AS nvarchar(20)), 1, N'zai01', N'2026-04-01'
+  FROM (SELECT 2 AS Renban, 6 AS ID, 611 AS Code UNION ALL SELECT 3, 37, 721 UNION ALL SELECT 4, 38, 731 UNION ALL SELECT 5, 7, 741
+        UNION ALL SELECT 6, 25, 811 UNION ALL SELECT 13, 6, 611 UNION ALL SELECT 14, 37, 721 UNION ALL SELECT 15, 38, 731
+        UNION ALL SELECT 16, 7, 741 UNION ALL SELECT 23, 25, 811) AS L;
 INSERT INTO M_ZaiKanjoKamoku (JimushoID, NaibuID, KamokuNaibuID, ShiyoKbn, KamokuCode, KamokuCodeChar, KamokuName, HyojiName, Furigana, KubunHenkoKbn, YosoKbn, KariKashiKbn, BSPLKbn, TotalHyoKbn, TotalGyoKbn, TotalLevelKbn, TotalSeifuKbn, ShukeisakiNaibuID, BumonShiyoKbn, ProjectShiyoKbn, KazeiKbn, ZeirituKbn, ZeiritsuHenkoKbn, InputKbn, SeikyuKbn, GokeiTenkiKbn, HojoShiyoKbn, SpaceHojoShiyoKbn, HojoNameTenkiKbn, HojoMeisaiOutputKbn, GuideDispKbn, ShuyoChangeKbn, LastUpdateUserID, LastUpdateTime, TokureiName) VALUES (N'0001', 1, 25, N'1', 811, N'811', N'材料仕入高', N'材料仕入高', N'', 0, N'61', N'0', N'P', N'0', 0, 0, N'0', 15, 1, 0, 40, N'5', N'0', N'1', N'1', 0, 0, 0, 0, 0, N'1', 0, N'zai01', N'2026-04-01', N'');
 INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID, LastUpdateUserID, LastUpdateTime)
   VALUES (N'0001', 1, 1, 5, 1, 0, N'0', N'P', N'0', N'0', N'0', N'0', N'0', N'0', 1, N'0', 0, 0, 0, 1, N'zai01', N'2026-04-01');

@@ -384,6 +384,52 @@ Public Class J06KbJobTests
     End Sub
 
     ''' <summary>
+    ''' 06-41 with 月次限界利益分析表 and 5期比較限界利益分析表 ticked on 出力様式, April to May typed, PDF and F9: after the
+    ''' April sale (110 thousand yen), an April fee (741, 20) that 06-31 counts wholly fixed (100 %) and May purchases (611,
+    ''' 30), each form's April page prints 変動費 (line 11) 0, 限界利益 (12) 110, 固定費 (34) 20 and 経常 (35) 90, its May
+    ''' page 変動費 30 (no cost was printed: report 12's lines held no account). The style, ratio and vouchers are put back after.
+    ''' </summary>
+    <Fact>
+    Public Sub MarginalProfitReportsSplitTheCostsOnReport12sLines()
+        Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
+        For Each v In {(99652, 4, 12, 741, 20000), (99653, 5, 20, 611, 30000)}
+            Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, " &
+                    "(SELECT KamokuNaibuID FROM M_ZaiKanjoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuCode = @p2), @p3, 2, @p3, @p3)", v.Item1, New Date(2026, v.Item2, v.Item3), v.Item4, v.Item5)
+        Next
+        Db.Exec("UPDATE M_ZaiKoteihiHiritsu SET KoteihiHiritsu = 100 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuCode = 741 AND KiKbn = '1'")
+        Try
+            result = J02GtOutputJobTests.Print("mnuKbKeieiBunsekiOutput", "ZaiKbKeieiBunsekiOutputEdit", "uclFromOutputMonth uclToOutputMonth",
+                                               Sub(screen)
+                                                   DirectCast(screen.Controls.Find("uclToOutputMonth", True).Single(), Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor).Value = 5
+                                                   BMenuJob.Press(screen, 6)
+                                               End Sub,
+                                               Function(f)
+                                                   If f.Name <> "frmZaiFw2PrintStyleInput" Then Return False
+                                                   Dim ticks As Control = f.Controls.Find("shtKeieiBunsekiOutputList", True).Single()
+                                                   BMenuJob.Click(ticks, 1, 5)
+                                                   BMenuJob.Click(ticks, 1, 6)
+                                                   BMenuJob.Press(f, 12)
+                                                   Return True
+                                               End Function)
+        Finally
+            PMsPage01JobTests.Exec("UPDATE M_ZaiOutputStyle SET KbRengetsuGenkaiOutputKbn = NULL, Kb5kiGenkaiOutputKbn = NULL WHERE JimushoID = '0001' AND NaibuID = 1")
+            Db.Exec("UPDATE M_ZaiKoteihiHiritsu SET KoteihiHiritsu = 0 WHERE JimushoID = '0001' AND NaibuID = 1")
+            Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (99652, 99653)")
+        End Try
+        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
+        Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
+        ' each form's page of the month (the pages part at "=== Page"); 0 prints blank
+        Dim pages As String() = result.Text.Split({"=== Page "}, StringSplitOptions.None)
+        Dim page As Func(Of String, Integer, String) = Function(form, month) pages.Single(Function(p) p.Contains("Form " & form & ":") AndAlso Text.RegularExpressions.Regex.IsMatch(p, "TeishutsuTsuki: " & month & "\r?\n"))
+        For Each form As String() In {({"ZaiKbRengetsuGenkaiRiekiOutputEdit", "Kingaku8"}), ({"ZaiKbGokiHikakuGenkaiRiekiOutputEdit", "Kingaku5"})}
+            For Each line In {(11, ""), (12, "110"), (34, "20"), (35, "90")}
+                Assert.Matches(String.Format("{0}\({1}\): +{2}\r?\n", form(1), line.Item1, line.Item2), page(form(0), 4))
+            Next
+            Assert.Matches(form(1) & "\(11\): +30\r?\n", page(form(0), 5))
+        Next
+    End Sub
+
+    ''' <summary>
     ''' 06-45 ローカルベンチマーク: the list offers its report, so F9 asks no report of the user but where to save the book
     ''' (a path typed into the save dialog), and writes the book there from its workbook template (the plain one shipped in
     ''' Crf/Zai/0, README): the client's name beside its caption on the input sheet, the periods' figures under theirs.

@@ -145,6 +145,47 @@ Public Class Kb2GraphJobTests
         Assert.Matches(figure, text)
     End Sub
 
+    ''' <summary>
+    ''' 比較損益分岐点図 with June materials (材料仕入高 811 from the deposit, 10,000) beside September's sale: September and
+    ''' F9 draw, F10, PDF and F9 print the income statement's lines, 当期製造原価 10,000 among them, and no line of the cost
+    ''' report (a line 材料仕入高 10,000 was drawn and printed after 当期純損益).
+    ''' </summary>
+    <Fact>
+    Public Sub ListsTheIncomeStatementsLinesOnly()
+        Dim reports As String() = Nothing
+        Dim shown As String = ""
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiKb2GraphPrint" Then Return False
+                                    DirectCast(f.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                    BMenuJob.Press(f, 9)
+                                    Return False
+                                End Function)
+        KcBasicCheckJobTests.WithSales(Sub()
+                                           Try
+                                               Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 8800984, 0, '0', @p0, 25, 10000, 2, 10000, 10000)", New Date(2026, 6, 15))
+                                               reports = Printed.Reports("ZaiKbHikakuSonnekiBunkitenOutputEdit", Sub() job.Run("mnuKb2HikakuSonnekiBunkiten", Sub(screen)
+                                                                                                                                                    DirectCast(screen.Controls.Find("uclShiteiTsuki", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 9
+                                                                                                                                                    BMenuJob.Press(screen, 9)
+                                                                                                                                                    For Each chart As Object In Charts(screen)
+                                                                                                                                                        For Each series As Object In DirectCast(chart.Series, IEnumerable)
+                                                                                                                                                            For c As Integer = 0 To chart.Categories.Count - 1
+                                                                                                                                                                shown &= chart.Categories(c) & " " & series.Name & ": " & Convert.ToString(series.Values(c)) & vbLf
+                                                                                                                                                            Next
+                                                                                                                                                        Next
+                                                                                                                                                    Next
+                                                                                                                                                    BMenuJob.Press(screen, 10)
+                                                                                                                                                End Sub))
+                                           Finally
+                                               Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 8800984")
+                                           End Try
+                                       End Sub)
+        Dim text As String = Assert.Single(reports)
+        Assert.Matches("当期製造原価 当期累計: 10000(\.0*)?\n", shown)
+        Assert.DoesNotContain("材料仕入高", shown)
+        Assert.Matches("KamokuName#(\d+): 当期製造原価\r?\n(?:.*\r?\n)*?.*RKingaku2#\1: +10,000\r?\n", text)
+        Assert.DoesNotContain("材料仕入高", text)
+    End Sub
+
     ''' <summary>The screen's charts</summary>
     Private Shared Function Charts(ByVal parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) If(c.GetType().Name = "ZaiKb2Chart", {c}, Charts(c)))

@@ -304,7 +304,7 @@ Public Class M4SpShosaiOutputSetteiJobTests
     End Sub
 
     ''' <summary>
-    ''' 13-61, 限界利益推移表's 設定 (its lines empty in the seed): 511 typed with Enter into the first account cell of line 1
+    ''' 13-61, 限界利益推移表's 設定 (its line 1 empty in the seed): 511 typed with Enter into the first account cell of line 1
     ''' stays, and 閉じる (F12) with its question answered Yes stores it: 設定 again shows 売上高 511 on the line. 06-41 with
     ''' 月次限界利益分析表 and 5期比較限界利益分析表 ticked on 出力様式 then prints the line with April's sale (110 thousand yen)
     ''' in each. The stored account and the style's ticks are put back at the end.
@@ -347,7 +347,7 @@ Public Class M4SpShosaiOutputSetteiJobTests
                                                    Return True
                                                End Function)
         Finally
-            Db.Exec("DELETE FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 12")
+            Db.Exec("DELETE FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 12 AND GyoRenban = 1")
             Db.Exec("UPDATE M_ZaiOutputStyle SET KbRengetsuGenkaiOutputKbn = NULL, Kb5kiGenkaiOutputKbn = NULL WHERE JimushoID = '0001' AND NaibuID = 1")
         End Try
         Assert.True(job.Errors.Count = 0 AndAlso Not job.Messages.Any(Function(m) m.Contains("エラー")), String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
