@@ -3801,12 +3801,14 @@ GO
 -- the rows carry; month 13
 -- the settlement vouchers, left out when @KessanShiwakeKbn is 1), in the columns of C_ZaiMotochoResult, per account
 -- (@syoriKbn 1), account and sub-account (2), or department and account (3; 4 also per month): for each group a balance
--- row (Syubetsu 1: the opening balance of the year - M_ZaiKamokuZandaka.KishuZandaka for accounts, M_ZaiHojoZandaka for
--- sub-accounts, 0 for departments - with the change of the months before @FromTsuki, on the debit side for a debit
+-- row for @FromTsuki and for each later month that has its rows, as ZaiGtMotochoLogic starts each month's running balance
+-- from its month's balance row (Syubetsu 1: the opening balance of the year - M_ZaiKamokuZandaka.KishuZandaka for accounts, M_ZaiHojoZandaka for
+-- sub-accounts, 0 for departments - with the change of the months before that month, on the debit side for a debit
 -- account, the credit side for a credit account; dated the first day of its month and with an empty MotoMMDD, as
 -- ZaiGtMotochoLogic dates the carry-forward rows it makes itself), then one row per voucher side standing on it (Syubetsu 10: the own side
 -- Ji..., the other side Aite..., the amount and the side's tax in MotoKari/Kashi...Kingaku by the own side,
--- JiKariKashiFlg '0' debit, '1' credit), in date and entry order (MotochoSortKey), and after each month's rows its month
+-- JiKariKashiFlg '0' debit, '1' credit; JiZeiritsu the M_ZaiZeiritsu rate of its JiZeiritsuKbn on its date, as
+-- ZaiFwShohizeiKbnLogic.GetZeiritsu gives it), in date and entry order (MotochoSortKey), and after each month's rows its month
 -- total (Syubetsu 20: the month's debits and credits, dated the month's last day, Tekiyo " n 月 計" as ZaiGtMotochoLogic
 -- words the month totals it makes itself; ZaiGtMotochoLogic.PageControl gives a row its running balance when a row
 -- follows it). Accounts: all (@OutPutKamoku 0), the
@@ -3954,8 +3956,18 @@ Line AS (
        AND (@syoriKbn NOT IN (3, 4) OR B.BumonNaibuID IS NOT NULL)
        AND (@syoriKbn <> 2 OR K.HojoShiyoKbn = 1)
 ),
+BalanceMonth (JiKamokuNaibuID, GHojo, GBumon, Tsukisu) AS (
+    SELECT L.JiKamokuNaibuID, L.GHojo, L.GBumon, CASE WHEN @syoriKbn = 4 THEN L.GTsuki ELSE P.FromTsukisu END
+      FROM Line AS L
+     CROSS JOIN Span AS P
+    UNION
+    SELECT L.JiKamokuNaibuID, L.GHojo, L.GBumon, L.Tsukisu
+      FROM Line AS L
+     CROSS JOIN Span AS P
+     WHERE @syoriKbn <> 4 AND L.Tsukisu > P.FromTsukisu
+),
 Result AS (
-    SELECT 1 AS Syubetsu, L.JiKamokuNaibuID, L.GHojo, L.GBumon, CASE WHEN @syoriKbn = 4 THEN L.GTsuki ELSE P.FromTsukisu END AS Tsukisuu,
+    SELECT 1 AS Syubetsu, L.JiKamokuNaibuID, L.GHojo, L.GBumon, M.Tsukisu AS Tsukisuu,
            MIN(L.JiKamokuCode) AS JiKamokuCode, MIN(L.JiKamokuCodeChar) AS JiKamokuCodeChar, MIN(L.JiHyojiName) AS JiHyojiName,
            MIN(L.JiHojoShiyoKbn) AS JiHojoShiyoKbn, MIN(L.JiBumonShiyoKbn) AS JiBumonShiyoKbn, MIN(L.JiProjectShiyoKbn) AS JiProjectShiyoKbn,
            MIN(CASE WHEN @syoriKbn = 2 THEN L.JiHojoCode END) AS JiHojoCode, MIN(CASE WHEN @syoriKbn = 2 THEN L.JiHojoHyojiName END) AS JiHojoHyojiName,
@@ -3964,16 +3976,16 @@ Result AS (
              * (CASE WHEN @syoriKbn = 1 THEN ISNULL((SELECT MAX(Z.KishuZandaka) FROM M_ZaiKamokuZandaka AS Z WHERE Z.JimushoID = @JimushoID AND Z.NaibuID = @NaibuID AND Z.KamokuNaibuID = L.JiKamokuNaibuID AND Z.KiKbn = CAST(@KiKbn AS nvarchar(2))), 0)
                      WHEN @syoriKbn = 2 THEN ISNULL((SELECT MAX(Z.KishuZandaka) FROM M_ZaiHojoZandaka AS Z WHERE Z.JimushoID = @JimushoID AND Z.NaibuID = @NaibuID AND Z.KamokuNaibuID = L.JiKamokuNaibuID AND Z.HojoNaibuID = L.GHojo AND Z.KiKbn = CAST(@KiKbn AS nvarchar(2))), 0)
                      ELSE 0 END
-                + SUM(CASE WHEN L.Tsukisu < CASE WHEN @syoriKbn = 4 THEN L.GTsuki ELSE P.FromTsukisu END THEN CASE WHEN L.Flg = '0' THEN L.Kingaku ELSE -L.Kingaku END * CASE WHEN L.JiTaishaku = '1' THEN -1 ELSE 1 END ELSE 0 END)) AS MotoKariKingaku,
+                + SUM(CASE WHEN L.Tsukisu < M.Tsukisu THEN CASE WHEN L.Flg = '0' THEN L.Kingaku ELSE -L.Kingaku END * CASE WHEN L.JiTaishaku = '1' THEN -1 ELSE 1 END ELSE 0 END)) AS MotoKariKingaku,
            CASE WHEN MIN(L.JiTaishaku) = '1' THEN 1 ELSE 0 END
              * (CASE WHEN @syoriKbn = 1 THEN ISNULL((SELECT MAX(Z.KishuZandaka) FROM M_ZaiKamokuZandaka AS Z WHERE Z.JimushoID = @JimushoID AND Z.NaibuID = @NaibuID AND Z.KamokuNaibuID = L.JiKamokuNaibuID AND Z.KiKbn = CAST(@KiKbn AS nvarchar(2))), 0)
                      WHEN @syoriKbn = 2 THEN ISNULL((SELECT MAX(Z.KishuZandaka) FROM M_ZaiHojoZandaka AS Z WHERE Z.JimushoID = @JimushoID AND Z.NaibuID = @NaibuID AND Z.KamokuNaibuID = L.JiKamokuNaibuID AND Z.HojoNaibuID = L.GHojo AND Z.KiKbn = CAST(@KiKbn AS nvarchar(2))), 0)
                      ELSE 0 END
-                + SUM(CASE WHEN L.Tsukisu < CASE WHEN @syoriKbn = 4 THEN L.GTsuki ELSE P.FromTsukisu END THEN CASE WHEN L.Flg = '0' THEN L.Kingaku ELSE -L.Kingaku END * CASE WHEN L.JiTaishaku = '1' THEN -1 ELSE 1 END ELSE 0 END)) AS MotoKashiKingaku,
+                + SUM(CASE WHEN L.Tsukisu < M.Tsukisu THEN CASE WHEN L.Flg = '0' THEN L.Kingaku ELSE -L.Kingaku END * CASE WHEN L.JiTaishaku = '1' THEN -1 ELSE 1 END ELSE 0 END)) AS MotoKashiKingaku,
            CAST(NULL AS int) AS SerialNumber, CAST(NULL AS datetime) AS DenpyoDate, 0 AS InputSortNumber, CAST(NULL AS nvarchar(2)) AS Flg
       FROM Line AS L
-     CROSS JOIN Span AS P
-     GROUP BY L.JiKamokuNaibuID, L.GHojo, L.GBumon, CASE WHEN @syoriKbn = 4 THEN L.GTsuki ELSE P.FromTsukisu END
+       JOIN BalanceMonth AS M ON M.JiKamokuNaibuID = L.JiKamokuNaibuID AND M.GHojo = L.GHojo AND M.GBumon = L.GBumon AND (@syoriKbn <> 4 OR M.Tsukisu = L.GTsuki)
+     GROUP BY L.JiKamokuNaibuID, L.GHojo, L.GBumon, M.Tsukisu
     UNION ALL
     SELECT 10, L.JiKamokuNaibuID, L.GHojo, L.GBumon, L.Tsukisu, L.JiKamokuCode, L.JiKamokuCodeChar, L.JiHyojiName, L.JiHojoShiyoKbn, L.JiBumonShiyoKbn,
            L.JiProjectShiyoKbn, L.JiHojoCode, L.JiHojoHyojiName, L.JiBumonCode, L.JiBumonName,
@@ -4004,6 +4016,7 @@ SELECT @JimushoID AS JimushoID, CAST(@NaibuID AS int) AS NaibuID, R.Syubetsu, R.
        CASE WHEN R.Syubetsu = 20 THEN N'　　　　　　　 ' + RIGHT(' ' + CAST(MONTH(OT.KikanTo) AS nvarchar(2)), 2) + N' 月 計' ELSE L.Tekiyo END AS Tekiyo,
        L.KakuninMarkNaibuID, L.InputStyleKbn, L.ModeKbn, L.TokureiName, CAST(0 AS bit) AS IsZeinukiSeparation,
        L.JiInputKbn, L.JiZeiritsuKbn, L.JiKazeiKbn, L.JiSeikyuKbn,
+       (SELECT TOP 1 Z.Zeiritsu FROM M_ZaiZeiritsu AS Z WHERE Z.JimushoID = @JimushoID AND Z.ZeiritsuKbn = L.JiZeiritsuKbn AND L.DenpyoDate BETWEEN Z.ZeiritsuTekiyoKikanFrom AND Z.ZeiritsuTekiyoKikanTo ORDER BY Z.ZeiritsuTekiyoKikanFrom) AS JiZeiritsu,
        L.AiteKamokuNaibuID, AK.KamokuCode AS AiteKamokuCode, AK.KamokuCodeChar AS AiteKamokuCodeChar, AK.HyojiName AS AiteHyojiName,
        AK.HojoShiyoKbn AS AiteHojoShiyoKbn, AK.BumonShiyoKbn AS AiteBumonShiyoKbn, AK.ProjectShiyoKbn AS AiteProjectShiyoKbn,
        L.AiteHojoNaibuID, AH.HojoCode AS AiteHojoCode, AH.HyojiName AS AiteHojoHyojiName, L.AiteBumonNaibuID, AB.BumonCode AS AiteBumonCode,

@@ -478,6 +478,8 @@ Namespace GrapeCity.Win.ElTabelle
             If c IsNot Nothing AndAlso c.Lock Then Return False
             If TemplateLocked(row, column) Then Return False
             If TypeOf EditorAt(row, column) Is Editors.ButtonEditor Then Return False
+            ' a read-only editor's cell is entered but takes no typing
+            If TypeOf EditorAt(row, column) Is Editors.Editor AndAlso DirectCast(EditorAt(row, column), Editors.Editor).ReadOnly Then Return False
             Return CanEnter(row, column)
         End Function
 

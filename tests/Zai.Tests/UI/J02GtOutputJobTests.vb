@@ -82,6 +82,48 @@ Public Class J02GtOutputJobTests
     End Sub
 
     ''' <summary>
+    ''' 02-52, April to July, CSV (written where the save dialog is told): 普通預金's July line (給料手当 25,000 paid on 7/25)
+    ''' goes on from April's 121,000 to 96,000, and the sale's line on 売上高 (税抜, 10%) gives its rate 10.0%.
+    ''' </summary>
+    <Fact>
+    Public Sub LedgerCsvGoesOnFromTheMonthBeforeAndGivesTheRate()
+        Dim csv As String = Path.Combine(Path.GetTempPath(), "J02Motocho" & Guid.NewGuid().ToString("N") & ".csv")
+        Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
+                      "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
+                      "VALUES ('0001', 1, @p0, 0, '0', 906, @p1, 37, 0, 25000, 25000, 0, 0, '0', '0', 0, '2', 2, 0, 25000, 25000, 0, 0, '0', '0', 0, '2', 25000, N'J02給料', 0, 1)",
+                 SerialNumber + 6, New Date(2026, 7, 25))
+        End Using
+        Try
+            result = Print("mnuGtMotochoOutput", "ZaiGtMotochoOutputEdit", "uclFromOutputMonth uclToOutputMonth",
+                           Sub(screen)
+                               DirectCast(screen.Controls.Find("uclToOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 7
+                               DirectCast(screen.Controls.Find("optCSV", True).Single(), RadioButton).Checked = True
+                           End Sub,
+                           Function(f)
+                               If Not FtScreen.IsFileDialog(f) Then Return False
+                               FtScreen.All(f).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = csv
+                               FtScreen.All(f).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save").PerformClick()
+                               Return True
+                           End Function)
+        Finally
+            Using con As SqlConnection = Connection.Create("Pap05DB")
+                con.Open()
+                Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber + 6)
+            End Using
+        End Try
+        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors))
+        Assert.True(File.Exists(csv), String.Join(" | ", result.Messages))
+        Dim rows As String()() = File.ReadAllLines(csv, System.Text.Encoding.GetEncoding("shift_jis")).Select(Function(l) l.Split(","c)).ToArray()
+        File.Delete(csv)
+        Dim rate As Integer = Array.IndexOf(rows(0), "自税率"), balance As Integer = Array.IndexOf(rows(0), "残高"), day As Integer = Array.IndexOf(rows(0), "西暦年月日")
+        Assert.Equal("96000", rows.Single(Function(r) r(0) = "131" AndAlso r(day) = "2026/07/25")(balance))
+        Assert.Equal("10.0%", rows.Single(Function(r) r(0) = "511" AndAlso r(day) = "2026/04/10")(rate))
+    End Sub
+
+    ''' <summary>
     ''' 02-52 as 検索元帳: its search sheet is headed 摘要 and 開始残高, and the account typed (普通預金, May to May) shows
     ''' its opening balance, April's 121,000, under 開始残高; from April, F9 prints its ledger with the April voucher's line.
     ''' The voucher is removed at the end.

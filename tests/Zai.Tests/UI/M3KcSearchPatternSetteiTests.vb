@@ -116,6 +116,42 @@ Public Class M3KcSearchPatternSetteiTests
         Assert.Equal("借方のみ,5:10.00%,借貸いずれか,貸方のみ,1 :適格", shown)
     End Sub
 
+    ''' <summary>
+    ''' 10-41: 5 typed into the first row's 検索パターン名 is not taken (the name is set through 設定); the name typed on the
+    ''' row's 設定 and stored (確認) is listed, and after F12 listed again when 10-41 is opened again.
+    ''' </summary>
+    <Fact>
+    Public Sub ThePatternNameIsSetThroughItsSettingOnly()
+        Dim typed As String = Nothing, listed As String = Nothing, kept As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            job.Run("mnuKcShiwakeErrorCheckShiji", Sub(screen)
+                                                       Dim sheet As GrapeCity.Win.ElTabelle.Sheet = DirectCast(screen.Controls.Find("shtSearchPattern", True).Single(), GrapeCity.Win.ElTabelle.Sheet)
+                                                       BMenuJob.Click(sheet, 1, 0)
+                                                       J02SwJobTests.Keyboard(screen, "5~")
+                                                       typed = sheet(1, 0).Text
+                                                       BMenuJob.Click(sheet, 2, 0)
+                                                       Dim setting As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "frmZaiKcShiwakeErrorSearchPatternSettei" AndAlso Not f.IsDisposed)
+                                                       If setting Is Nothing Then Return
+                                                       BMenuJob.Type(setting.Controls.Find("txtSearchPatternName", True).Single(), "K41名")
+                                                       BMenuJob.Press(setting, 10)
+                                                       DirectCast(setting.ActiveControl, Button).PerformClick()
+                                                       Application.DoEvents()
+                                                       listed = sheet(1, 0).Text
+                                                       BMenuJob.Press(screen, 12)
+                                                       Dim again As Form = job.Open("mnuKcShiwakeErrorCheckShiji")
+                                                       If again Is Nothing Then Return
+                                                       kept = DirectCast(again.Controls.Find("shtSearchPattern", True).Single(), GrapeCity.Win.ElTabelle.Sheet)(1, 0).Text
+                                                   End Sub)
+        Finally
+            PMsPage01JobTests.Exec("DELETE FROM M_ZaiShiwakeErrCheck WHERE JimushoID = '0001' AND NaibuID = 1")
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("", typed)
+        Assert.Equal("K41名", listed)
+        Assert.Equal("K41名", kept)
+    End Sub
+
     ''' <summary>The drop-down named, or the one inside the control named.</summary>
     Private Shared Function Box(ByVal screen As Form, ByVal name As String) As ComboBox
         Dim c As Control = screen.Controls.Find(name, True).Single()
