@@ -554,7 +554,7 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         ''' <summary>
         ''' アクティブな行の名称のセルを、その行の階層 L(空は 0)に合わせて結合し直します:
         ''' 名称の最初の列 + 最大の階層 - L の列から、階層 0 の名称の列数だけ続く最後の列
-        ''' (最初の列 + 最大の階層 + 列の数 - 1)までです。
+        ''' (最初の列 + 最大の階層 + 列の数 - 1)までです。名称は、名称の列のどれにあっても、結合したセル(その最初の列)に置きます。
         ''' </summary>
         Public Sub SetCellMerge()
             Dim row As Integer = ActivePosition.Row
@@ -563,8 +563,15 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Integer.TryParse(Convert.ToString(Me(m_LevelColumn, row).Value), level)
             level = Math.Max(0, Math.Min(m_MaxLevel, level))
             Dim lastColumn As Integer = m_NameStartColumn + m_MaxLevel + m_NameColumnCount - 1
+            Dim first As Integer = m_NameStartColumn + m_MaxLevel - level
+            For column As Integer = m_NameStartColumn To lastColumn
+                If column <> first AndAlso Me(column, row).Value IsNot Nothing Then
+                    If Me(first, row).Value Is Nothing Then Me(first, row).Value = Me(column, row).Value
+                    Me(column, row).Value = Nothing
+                End If
+            Next
             UnMerge(New Range(m_NameStartColumn, row, lastColumn, row))
-            Merge(New Range(m_NameStartColumn + m_MaxLevel - level, row, lastColumn, row))
+            Merge(New Range(first, row, lastColumn, row))
         End Sub
 
     End Class

@@ -481,6 +481,13 @@ Namespace GrapeCity.Win.ElTabelle
             Return CanEnter(row, column)
         End Function
 
+        ''' <summary>Locks or unlocks each cell of a view row (the row's Lock)</summary>
+        Friend Sub LockRow(ByVal row As Integer, ByVal value As Boolean)
+            For c As Integer = 0 To GridColumnCount() - 1
+                GetCell(row, c).Lock = value
+            Next
+        End Sub
+
         ''' <summary>Whether a view cell's template cell is locked (a multi-row sheet's template locks every record's cell there)</summary>
         Friend Overridable Function TemplateLocked(ByVal row As Integer, ByVal column As Integer) As Boolean
             Return False
@@ -866,6 +873,8 @@ Namespace GrapeCity.Win.ElTabelle
         Protected ReadOnly Property CurrentRow As Integer
             Get
                 If m_Leaving Then Return m_LastRow
+                ' a cell made current while the rows are not laid out yet (Redraw off) is the current one already
+                If m_PendingRow >= 0 Then Return m_PendingRow
                 Return If(View.CurrentCell Is Nothing, Math.Max(0, m_LastRow), View.CurrentCell.RowIndex)
             End Get
         End Property
@@ -873,6 +882,8 @@ Namespace GrapeCity.Win.ElTabelle
         Protected ReadOnly Property CurrentColumn As Integer
             Get
                 If m_Leaving Then Return m_LastColumn
+                ' a cell made current while the rows are not laid out yet (Redraw off) is the current one already
+                If m_PendingRow >= 0 Then Return m_PendingColumn
                 Return If(View.CurrentCell Is Nothing, Math.Max(0, m_LastColumn), View.CurrentCell.ColumnIndex)
             End Get
         End Property
@@ -1490,6 +1501,9 @@ Namespace GrapeCity.Win.ElTabelle
             RaiseEvent EnteredCell(Me, EventArgs.Empty)
         End Sub
 
+        ''' <summary>The cell whose typed value was stored: its change is told once its edit is left and not refused</summary>
+        Private m_Changed As Position?
+
         Protected Overrides Sub OnCellEdited(row As Integer, column As Integer)
             Rows(row).Modified = True
             RaiseEvent CellNotify(Me, New CellNotifyEventArgs(New Position(column, row), CellNotifyEvents.DataValueChanged))
@@ -1498,11 +1512,16 @@ Namespace GrapeCity.Win.ElTabelle
             If TypeOf editor Is Editors.CheckBoxEditor OrElse TypeOf editor Is Editors.ComboBoxEditor Then
                 RaiseEvent CellNotify(Me, New CellNotifyEventArgs(New Position(column, row), CellNotifyEvents.ValueChanged))
             End If
+            ' a typed value changes the cell as the control does, after LeaveEdit (which may refuse it)
+            If BeforeEdit IsNot Nothing AndAlso View.IsCurrentCellInEditMode Then
+                m_Changed = New Position(column, row)
+                Return
+            End If
             RaiseEvent ValueChanged(Me, New ValueChangedEventArgs() With {.Position = New Position(column, row)})
         End Sub
 
         ''' <summary>A value set by code on one of the sheet's cells raises ValueChanged too, as the control does (the user's
-        ''' edit raises it once stored, in OnCellEdited; a copy of a cell raises none, nor a set while an edit is left: its
+        ''' edit raises it once left unrefused, in OnEditEnded; a copy of a cell raises none, nor a set while an edit is left: its
         ''' cell then holds its value from before, which a handler would read and keep over the edit's)</summary>
         Friend Overrides Sub OnValueSet(ByVal cell As Cell)
             If StoringEdit OrElse Edited IsNot Nothing OrElse FindCell(cell.GridRow, cell.GridColumn) IsNot cell Then Return
@@ -1512,6 +1531,9 @@ Namespace GrapeCity.Win.ElTabelle
         Protected Overrides Sub OnEditEnded(row As Integer, column As Integer)
             Dim e As New LeaveEditEventArgs() With {.Position = New Position(column, row)}
             LeaveEditing(row, column, Sub() RaiseEvent LeaveEdit(Me, e))
+            Dim changed As Position? = m_Changed
+            m_Changed = Nothing
+            If changed.HasValue AndAlso Not e.Cancel Then RaiseEvent ValueChanged(Me, New ValueChangedEventArgs() With {.Position = changed.Value})
             If e.Cancel Then KeepEditing(row, column)
             If e.NewPositionSet Then
                 ' a handler chose the cell to go to after the edit

@@ -64,10 +64,107 @@ Public Class BBmInputJobTests
         Assert.Equal(New String() {"B31 B31営業 0", "B32 B32管理 0"}, stored.ToArray())
     End Sub
 
-    ''' <summary>Types level 0, the code and the name into the row's cells, each as the user types into a cell.</summary>
-    Private Shared Sub TypeRow(sheet As JalnorexSheetEx, row As Integer, code As String, name As String)
+    ''' <summary>
+    ''' 05-31 by the keys, the screen opened again on B33 and B34: B33 typed over B34's code and Enter: 部門コードが重複しています。
+    ''' (answered), Escape gives the cell B34 back, and 終了 (F12) saves B33 and B34 once each.
+    ''' </summary>
+    <Fact>
+    Public Sub EscapedDuplicateCodeIsNotSaved()
+        Dim shown As String = Nothing
+        Dim stored As New List(Of String)()
+        Dim job As New BMenuJob(Function(f) False)
+        Dim departments As Object()() = New Object()() {New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}}
+        Dim bumonKanri As Object() = ClientSettings.Switch(departments)
+        Try
+            job.Run("mnuBmInput", Sub(screen)
+                                      Dim sheet = DirectCast(screen.Controls.Find("shtBumonInfo", True).Single(), JalnorexSheetEx)
+                                      sheet.Focus()
+                                      TypeRow(sheet, 0, "B33", "B33営業")
+                                      TypeRow(sheet, 1, "B34", "B34総務")
+                                      DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                      Application.DoEvents()
+                                      Dim again As Form = job.Open("mnuBmInput")
+                                      sheet = DirectCast(again.Controls.Find("shtBumonInfo", True).Single(), JalnorexSheetEx)
+                                      sheet.Focus()
+                                      sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(1, 1)
+                                      J02SwJobTests.Keyboard(again, "B33~^")
+                                      shown = sheet(1, 1).Text
+                                      U2AcrossScreensTests.KeyToFocused(again, Keys.F12)
+                                  End Sub)
+            stored = Saved("'B33', 'B34'")
+        Finally
+            Forget("'B33', 'B34'")
+            ClientSettings.Restore(departments, bumonKanri)
+        End Try
+        Assert.Empty(job.Errors)
+        Assert.Contains(job.Messages, Function(m) m.Contains("部門コードが重複しています"))
+        Assert.Equal("B34", shown)
+        Assert.Equal(New String() {"B33 B33営業 0", "B34 B34総務 0"}, stored.ToArray())
+    End Sub
+
+    ''' <summary>
+    ''' 05-31: a level-1 department typed (its name one column left of the level-0 names, in the merged cell) stands so
+    ''' after the screen is opened again: Return from its code lands on its name.
+    ''' </summary>
+    <Fact>
+    Public Sub LevelOneNameStandsInItsMergedCellAfterReopening()
+        Dim landed As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Dim departments As Object()() = New Object()() {New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}}
+        Dim bumonKanri As Object() = ClientSettings.Switch(departments)
+        Try
+            job.Run("mnuBmInput", Sub(screen)
+                                      Dim sheet = DirectCast(screen.Controls.Find("shtBumonInfo", True).Single(), JalnorexSheetEx)
+                                      sheet.Focus()
+                                      TypeRow(sheet, 0, "B35", "B35全社", 1)
+                                      DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                      Application.DoEvents()
+                                      Dim again As Form = job.Open("mnuBmInput")
+                                      sheet = DirectCast(again.Controls.Find("shtBumonInfo", True).Single(), JalnorexSheetEx)
+                                      sheet.Focus()
+                                      Dim row As Integer = Enumerable.Range(0, sheet.MaxRows).First(Function(r) sheet(1, r).Text = "B35")
+                                      sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(1, row)
+                                      J02SwJobTests.Keyboard(again, "~")
+                                      landed = sheet.ActivePosition.Column & " " & sheet.ActiveCell.Text
+                                  End Sub)
+        Finally
+            Forget("'B35'")
+            ClientSettings.Restore(departments, bumonKanri)
+        End Try
+        Assert.Empty(job.Errors)
+        Assert.Equal("9 B35全社", landed)
+    End Sub
+
+    Private Shared Function Saved(codes As String) As List(Of String)
+        Dim stored As New List(Of String)()
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Using cmd As New SqlCommand("SELECT BumonCode, BumonName, BumonLevel FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonCode IN (" & codes & ") ORDER BY BumonCode, BumonName", con)
+                Using reader As SqlDataReader = cmd.ExecuteReader()
+                    While reader.Read()
+                        stored.Add(String.Format("{0} {1} {2}", reader(0), reader(1), reader(2)))
+                    End While
+                End Using
+            End Using
+        End Using
+        Return stored
+    End Function
+
+    Private Shared Sub Forget(codes As String)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            For Each table As String In {"M_CmmZaiKomonsakiBumonInfo", "M_CmmKomonsakiBumonInfo"}
+                Using cmd As New SqlCommand("DELETE FROM " & table & " WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonCode IN (" & codes & ")", con)
+                    cmd.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>Types the level (0 unless given), the code and the name into the row's cells, each as the user types into a cell.</summary>
+    Private Shared Sub TypeRow(sheet As JalnorexSheetEx, row As Integer, code As String, name As String, Optional level As Integer = 0)
         Dim view As DataGridView = sheet.Controls.OfType(Of DataGridView)().Single()
-        For Each cell As KeyValuePair(Of Integer, String) In {New KeyValuePair(Of Integer, String)(0, "0"), New KeyValuePair(Of Integer, String)(1, code), New KeyValuePair(Of Integer, String)(10, name)}
+        For Each cell As KeyValuePair(Of Integer, String) In {New KeyValuePair(Of Integer, String)(0, CStr(level)), New KeyValuePair(Of Integer, String)(1, code), New KeyValuePair(Of Integer, String)(10 - level, name)}
             sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(cell.Key, row)
             sheet.EditState = True
             view.EditingControl.Text = cell.Value

@@ -93,4 +93,32 @@ Public Class M3CfChoseiInputTests
         Assert.Contains("ChoseiKamokuKbn: 入力", report)
     End Sub
 
+    ''' <summary>
+    ''' 08-32 by the keys: the row of an input-kind account is locked but for its amount (SetColorAndEditing): 12 typed
+    ''' into its 備考 is not taken, 34 typed into its 金額 is.
+    ''' </summary>
+    <Fact>
+    Public Sub ALockedRowTakesTypingInItsAmountOnly()
+        Dim shown As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            Db.Exec("INSERT INTO M_ZaiCFChoseiKamoku (JimushoID, NaibuID, ChoseiInputKbn, ChoseiKamokuNaibuID, DisplayOrder, ChoseiKamokuCode, ChoseiKamokuName, ChoseiKamokuKbn, DeleteKahiKbn, Biko, Kingaku) VALUES ('0001', 1, '01', 9833, 99, '0099', N'M3入力科目', '1', 1, '', 0)")
+            CCfCashFlowOn.Run("1", Sub() job.Run("mnuCfChoseiInput", Sub(screen)
+                                                                          Dim sheet = DirectCast(screen.Controls.Find("shtChoseiKamokuList", True).Single(), JalnorexSheetEx)
+                                                                          Dim row As Integer = Enumerable.Range(0, sheet.MaxRows).First(Function(r) sheet(0, r).Text = "0099")
+                                                                          sheet.Focus()
+                                                                          For Each typed In {New With {.Column = 3, .Keys = "12"}, New With {.Column = 2, .Keys = "34"}}
+                                                                              sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(typed.Column, row)
+                                                                              J02SwJobTests.Keyboard(screen, typed.Keys)
+                                                                          Next
+                                                                          sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(3, row)
+                                                                          shown = sheet(3, row).Text & "|" & sheet(2, row).Text
+                                                                      End Sub))
+        Finally
+            Db.Exec("DELETE FROM M_ZaiCFChoseiKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChoseiKamokuNaibuID = 9833")
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+        Assert.Equal("|34", shown)
+    End Sub
+
 End Class
