@@ -1329,14 +1329,16 @@ Namespace GrapeCity.Win.ElTabelle
         ''' <summary>Does what a key would do</summary>
         Public Sub KeyAction(ByVal action As KeyAction)
             ' Return from a LeaveCell handler (048's AllLeaveCell) ends the edit only: the cell's move is already under way
-            If action = ElTabelle.KeyAction.Return AndAlso m_InLeaveCell Then action = ElTabelle.KeyAction.EndEdit
+            ' (so does 08-42's UpCell, from its code cell's LeaveCell)
+            If (action = ElTabelle.KeyAction.Return OrElse action = ElTabelle.KeyAction.UpCell) AndAlso m_InLeaveCell Then action = ElTabelle.KeyAction.EndEdit
             Select Case action
                 Case ElTabelle.KeyAction.NextRow : MoveBy(1, 0, False)
-                Case ElTabelle.KeyAction.PreviousRow : MoveBy(-1, 0, False)
-                Case ElTabelle.KeyAction.NextColumn : MoveBy(0, 1, CurrentColumn = View.ColumnCount - 1 AndAlso CurrentRow < View.RowCount - 1) ' from the row's end on to the next row
+                Case ElTabelle.KeyAction.PreviousRow, ElTabelle.KeyAction.UpCell : MoveBy(-1, 0, False)
+                ' from the row's end on to the next row; a list of one column has no next column (01-34's key list stays on its key)
+                Case ElTabelle.KeyAction.NextColumn, ElTabelle.KeyAction.ColumnNext : MoveBy(0, 1, CurrentColumn = View.ColumnCount - 1 AndAlso CurrentRow < View.RowCount - 1 AndAlso View.ColumnCount > 1)
                 Case ElTabelle.KeyAction.PreviousColumn : MoveBy(0, -1, False)
-                Case ElTabelle.KeyAction.ForwardCell, ElTabelle.KeyAction.Return : MoveBy(0, 1, True)
-                Case ElTabelle.KeyAction.BackwardCell : MoveBy(0, -1, True)
+                Case ElTabelle.KeyAction.ForwardCell, ElTabelle.KeyAction.Return, ElTabelle.KeyAction.NextCell, ElTabelle.KeyAction.NextCellEnter, ElTabelle.KeyAction.MoveNext, ElTabelle.KeyAction.MoveNextForceCell : MoveBy(0, 1, True)
+                Case ElTabelle.KeyAction.BackwardCell, ElTabelle.KeyAction.PreviousCell, ElTabelle.KeyAction.PreviousCellEnter, ElTabelle.KeyAction.MoveReverse, ElTabelle.KeyAction.MovePrevForceCell : MoveBy(0, -1, True)
                 Case ElTabelle.KeyAction.MoveToNextColumnOrHome : MoveBy(0, 1, True)
                 Case ElTabelle.KeyAction.MoveToNextRowOrTop
                     ' the row below the current cell (below its merged range), else the top of the next column
@@ -1345,7 +1347,8 @@ Namespace GrapeCity.Win.ElTabelle
                         below = Math.Max(below, m.BottomRow + 1)
                     Next
                     If below < View.RowCount Then MoveBy(below - CurrentRow, 0, False) Else MoveBy(-CurrentRow, 1, True)
-                Case ElTabelle.KeyAction.EndEdit : EditState = False
+                Case ElTabelle.KeyAction.EndRow : MoveBy(View.RowCount - 1 - CurrentRow, 0, False)
+                Case ElTabelle.KeyAction.EndEdit, ElTabelle.KeyAction.StopEdit, ElTabelle.KeyAction.ExitCellEditing, ElTabelle.KeyAction.CompleteEdit : EditState = False
                 Case ElTabelle.KeyAction.BeginEdit : EditState = True
                 Case ElTabelle.KeyAction.Cancel : View.CancelEdit() : EditState = False
             End Select

@@ -85,6 +85,36 @@ Public Class M3CfChoseiKamokuInputTests
     End Sub
 
     ''' <summary>
+    ''' 08-42 from its menu button, 0050 CHOSEI1 listed and clicked: 行追加 (F6) adds a row, where 60 typed with Return moves
+    ''' on to the name and CHOSEI2 is typed with Return; 終了 saves the new row as 0060 CHOSEI2 and leaves 0050 CHOSEI1 as it was.
+    ''' </summary>
+    <Fact>
+    Public Sub ARowAddedTakesItsCodeAndNameByReturn()
+        Dim job As New BMenuJob(Function(f) False)
+        Dim named As String = "SELECT ChoseiKamokuName FROM M_ZaiCFChoseiKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChoseiInputKbn = '01' AND ChoseiKamokuCode = @p0"
+        Dim counted As String = "SELECT COUNT(*) FROM M_ZaiCFChoseiKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChoseiInputKbn = '01'"
+        Dim before As Integer
+        Try
+            Db.Exec("INSERT INTO M_ZaiCFChoseiKamoku (JimushoID, NaibuID, ChoseiInputKbn, ChoseiKamokuNaibuID, DisplayOrder, ChoseiKamokuCode, ChoseiKamokuName, ChoseiKamokuKbn, DeleteKahiKbn, Biko, Kingaku) VALUES ('0001', 1, '01', 9845, 9, '0050', N'CHOSEI1', '1', 1, '', 0)")
+            before = CInt(Db.Scalar(counted))
+            CCfCashFlowOn.Run("1", Sub() job.Run("mnuCfChoseiKamokuInput", Sub(screen)
+                                                                                Dim sheet = DirectCast(screen.Controls.Find("shtChoseiKamokuList", True).Single(), JalnorexSheetEx)
+                                                                                sheet.Focus()
+                                                                                BMenuJob.Click(sheet, 1, Enumerable.Range(0, sheet.MaxRows).First(Function(r) sheet(0, r).Text = "0050"))
+                                                                                BMenuJob.Press(screen, 6)
+                                                                                PMsPage01JobTests.KeyIn(screen, "60~CHOSEI2~")
+                                                                                BMenuJob.Press(screen, 12)
+                                                                            End Sub))
+            Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+            Assert.Equal("CHOSEI1", Db.Scalar(named, "0050"))
+            Assert.Equal("CHOSEI2", Db.Scalar(named, "0060"))
+            Assert.Equal(before + 1, CInt(Db.Scalar(counted)))
+        Finally
+            Db.Exec("DELETE FROM M_ZaiCFChoseiKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChoseiInputKbn = '01' AND ChoseiKamokuCode IN ('0050', '0060')")
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' 出力指示 (F9) of 08-42 from its menu button: the print dialog's PDF and 印刷 (F9) print the adjustment account
     ''' list (ZaiCfChoseiKamokuOutputEdit, which no part held): the test's account by its category, name and kind (入力).
     ''' </summary>

@@ -338,6 +338,42 @@ Public Class PMsPage01JobTests
     End Sub
 
     ''' <summary>
+    ''' 01-34 キー摘要: Shift+Enter on the key list's second row moves up to the first; K1 typed there with Enter leaves the
+    ''' list on K1's row and takes the focus into the 摘要 list, where TEKI1 is typed with Enter; 終了 stores TEKI1 under K1.
+    ''' </summary>
+    <Fact>
+    Public Sub KeySummaryTypedAfterTheKeysEnterIsSavedUnderIt()
+        Dim upTo As Integer = -1, keyRow As Integer = -1, stored As Object = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            job.Run("mnuMsTekiyoInput", Sub(screen)
+                                            Dim tree = DirectCast(screen.Controls.Find("treBase", True).Single(), TreeView)
+                                            tree.SelectedNode = tree.Nodes(0).Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = "キー摘要登録・訂正")
+                                            Application.DoEvents()
+                                            Dim list = DirectCast(screen.Controls.Find("shtTekiyoKey", True).Single(), JalnorexSheetEx)
+                                            list.Focus()
+                                            BMenuJob.Click(list, 0, 1)
+                                            ' Shift+Enter as the key reaches the grid (Shift held)
+                                            GetType(JalnorexSheetEx).GetMethod("ProcessCmdKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list, New Object() {New Message(), Keys.Enter Or Keys.Shift})
+                                            Application.DoEvents()
+                                            upTo = list.ActivePosition.Row
+                                            KeyIn(screen, "K1~")
+                                            keyRow = list.ActivePosition.Row
+                                            KeyIn(screen, "TEKI1~")
+                                            BMenuJob.Press(screen, 12)
+                                        End Sub)
+            stored = Scalar("SELECT k.KeyTekiyoKey FROM M_ZaiTekiyoKeyMeisai m, M_ZaiTekiyoKey k WHERE m.JimushoID = '0001' AND m.NaibuID = 1 AND m.Tekiyo = 'TEKI1' AND k.JimushoID = m.JimushoID AND k.NaibuID = m.NaibuID AND k.KeyTekiyoNaibuID = m.KeyTekiyoNaibuID")
+        Finally
+            Exec("DELETE FROM M_ZaiTekiyoKeyMeisai WHERE JimushoID = '0001' AND NaibuID = 1 AND Tekiyo = 'TEKI1'")
+            Exec("DELETE FROM M_ZaiTekiyoKey WHERE JimushoID = '0001' AND NaibuID = 1 AND KeyTekiyoKey = 'K1'")
+        End Try
+        Assert.Empty(job.Errors)
+        Assert.Equal(0, upTo)
+        Assert.Equal(0, keyRow)
+        Assert.Equal("K1", stored)
+    End Sub
+
+    ''' <summary>
     ''' 01-34 出力指示 (F9), its account range typed reversed (611 ~ 111), 印刷 (F9): refused with words for a range whose
     ''' 至 is before its 自.
     ''' </summary>
@@ -583,6 +619,22 @@ Public Class PMsPage01JobTests
         Application.DoEvents()
         view(column, row).Value = text
         Application.DoEvents()
+    End Sub
+
+    ''' <summary>Keys typed on the keyboard ("~" is Enter): each goes to the focused control as a key down and, where the
+    ''' key down leaves it unhandled, as a character to the control then focused (a cell's editor once the key starts the edit).</summary>
+    Friend Shared Sub KeyIn(ByVal screen As Form, ByVal typed As String)
+        Dim wndProc As MethodInfo = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+        For Each ch As Char In typed
+            Dim focused As Control = Descendants(screen).Last(Function(c) c.Focused)
+            Dim down As Message = Message.Create(focused.Handle, &H100, New IntPtr(If(ch = "~"c, Keys.Enter, CType(AscW(ch), Keys))), IntPtr.Zero)
+            If focused.PreProcessControlMessage(down) <> PreProcessControlState.MessageProcessed Then
+                wndProc.Invoke(focused, New Object() {down})
+                focused = Descendants(screen).Last(Function(c) c.Focused)
+                wndProc.Invoke(focused, New Object() {Message.Create(focused.Handle, &H102, New IntPtr(If(ch = "~"c, 13, AscW(ch))), IntPtr.Zero)})
+            End If
+            Application.DoEvents()
+        Next
     End Sub
 
     ''' <summary>The Validated event a control raises when its user leaves it.</summary>
