@@ -276,6 +276,19 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             End Select
         End Sub
 
+        ''' <summary>
+        ''' ファンクションキーは、フォーカスのあるコントロールとその親が処理しなければ、ダイアログキーの処理(ProcessDialogKey。
+        ''' フォーカスの位置によってすべてのキーを処理済みにする画面があります)より前に、画面のファンクションキーとして処理します
+        ''' </summary>
+        Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
+            Dim e As New KeyEventArgs(keyData)
+            If e.KeyCode >= Keys.F1 AndAlso e.KeyCode <= Keys.F12 AndAlso Not e.Control AndAlso Not e.Alt Then
+                OnKeyDown(e)
+                Return True
+            End If
+            Return MyBase.ProcessCmdKey(msg, keyData)
+        End Function
+
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             If e.KeyCode >= Keys.F1 AndAlso e.KeyCode <= Keys.F12 AndAlso Not e.Control AndAlso Not e.Alt Then
                 Dim number As Integer = e.KeyCode - Keys.F1 + 1

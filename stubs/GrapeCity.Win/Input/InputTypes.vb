@@ -834,9 +834,16 @@ Namespace GrapeCity.Win.Input
             menu.MenuItems.Add(New MenuItem("すべて選択(&A)", Sub(s, e) Me.SelectAll()))
             Me.ContextMenu = menu
         End Sub
-        ''' <summary>A Validating handler that moves the focus doesn't validate this box again while it runs (Mono validates on every focus move).</summary>
+        ''' <summary>
+        ''' A Validating handler that moves the focus doesn't validate this box again while it runs (Mono validates on every focus
+        ''' move): that move is refused, so the focus stays in the box and no Validated runs before its check has decided (on .NET
+        ''' the editor's Select() while its box has the focus moves nothing and validates nothing).
+        ''' </summary>
         Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
-            If validatingNow Then Return
+            If validatingNow Then
+                e.Cancel = True
+                Return
+            End If
             validatingNow = True
             Try
                 MyBase.OnValidating(e)

@@ -168,6 +168,25 @@ Public Class BSpKaikeiDataJobTests
         Assert.Contains("""現金"",111,"""",0,""P"",""B"",4321,0,4321,4321,0,0,4321,4321,4321", written)
     End Sub
 
+    ''' <summary>13-51's list: F10 (確認へ) typed on the keyboard while the list has the focus puts the focus on 確認.</summary>
+    <Fact>
+    Public Sub F10OnTheListGoesToTheConfirmButton()
+        Dim job As New BMenuJob(Function(f) False)
+        Dim focused As Boolean
+        job.Run("mnuSpKaikeiDataHyodaiInput", Sub(screen)
+                                                  Dim view As DataGridView = BMenuJob.GridView(screen.Controls.Find("dgdKaikeiDataHyodai", True).Single())
+                                                  view.Focus()
+                                                  Application.DoEvents()
+                                                  ' as the message loop hands the key on: first its preprocessing, then the view itself
+                                                  Dim down As Message = Message.Create(view.Handle, &H100, New IntPtr(CInt(Keys.F10)), IntPtr.Zero)
+                                                  If view.PreProcessControlMessage(down) <> PreProcessControlState.MessageProcessed Then GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view, {down})
+                                                  Application.DoEvents()
+                                                  focused = screen.Controls.Find("btnBaseAffirmation", True).Single().Focused
+                                              End Sub)
+        Assert.Empty(job.Errors)
+        Assert.True(focused, "F10 left the focus in the list")
+    End Sub
+
     Private Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)
         Using cmd As New SqlCommand(sql, con)
             For i As Integer = 0 To values.Length - 1

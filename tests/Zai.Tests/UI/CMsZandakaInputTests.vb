@@ -118,6 +118,32 @@ Public Class CMsZandakaInputTests
         Assert.Empty(Printed.PastTheEdge(text))
     End Sub
 
+    ''' <summary>
+    ''' 01-37, 経過月の残高入力 with 14 typed into the month and F9, then F12: each says only 月の範囲が正しくありません。 (the
+    ''' month's check runs no handler of the screen with 14), the focus stays in the month and the screen stays open.
+    ''' </summary>
+    <Fact>
+    Public Sub F9AndF12WithMonth14SayOnlyTheRangeMessage()
+        Dim job As New BMenuJob(Function(f) False)
+        Dim said As String() = Nothing
+        Dim focused, open As Boolean
+        job.Run("mnuMsZandakaInput", Sub(screen)
+                                         DirectCast(screen.Controls.Find("optInputMethod1", True).Single(), RadioButton).PerformClick()
+                                         Application.DoEvents()
+                                         Dim month As Control = screen.Controls.Find("uclKeikaTsuki", True).Single().Controls.Find("txtTsukiAppoint", True).Single()
+                                         BMenuJob.Type(month, "14")
+                                         BMenuJob.Press(screen, 9)
+                                         BMenuJob.Press(screen, 12)
+                                         said = job.Messages.ToArray()
+                                         focused = month.Focused
+                                         open = Not screen.IsDisposed AndAlso screen.Visible
+                                     End Sub)
+        Assert.Empty(job.Errors)
+        Assert.Equal(New String() {"OK 月の範囲が正しくありません。", "OK 月の範囲が正しくありません。"}, said)
+        Assert.True(focused, "the focus left the month")
+        Assert.True(open, "the screen closed")
+    End Sub
+
     ''' <summary>Types 50,000 as the opening balance of 現金 (111) and of 買掛金 (311) on the month sheet.</summary>
     Private Shared Sub TypeOpeningBalances(ByVal screen As Form)
         Dim sheet = DirectCast(screen.Controls.Find("shtKamokuZandakaTsuki", True).Single(), JalnorexSheetEx)

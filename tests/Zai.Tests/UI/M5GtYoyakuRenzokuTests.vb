@@ -63,6 +63,25 @@ Namespace UI
             Assert.DoesNotContain(job.Messages, Function(m) m.Contains("例外"))
         End Sub
 
+        ''' <summary>02-58 with 14 typed into 出力月 and F9: 月の範囲が正しくありません。, the focus stays in the month, so F9 again refuses again.</summary>
+        <Fact>
+        Public Sub F9WithMonth14KeepsTheFocusInTheMonth()
+            Dim job As New BMenuJob(Function(f) False)
+            Dim said As String() = Nothing
+            Dim focused As Boolean
+            job.Run("mnuGtYoyakuRenzokuOutput", Sub(screen)
+                                                    Dim month As Control = screen.Controls.Find("uclMonth", True).Single().Controls.Find("txtTsukiAppoint", True).Single()
+                                                    BMenuJob.Type(month, "14")
+                                                    BMenuJob.Press(screen, 9)
+                                                    focused = month.Focused
+                                                    BMenuJob.Press(screen, 9)
+                                                    said = job.Messages.ToArray()
+                                                End Sub)
+            Assert.Empty(job.Errors)
+            Assert.True(focused, "the focus left the month")
+            Assert.Equal(New String() {"OK 月の範囲が正しくありません。", "OK 月の範囲が正しくありません。"}, said)
+        End Sub
+
         ''' <summary>Opens the screen from the menu and returns the reservation filter its Load set.</summary>
         Private Shared Function LoadedFilter() As String
             Dim filter As String = Nothing
