@@ -38,23 +38,9 @@ Public Class BBmInputJobTests
                                       DirectCast(screen.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
                                       Application.DoEvents()
                                   End Sub)
-            Using con As SqlConnection = Connection.Create("Pap05DB")
-                con.Open()
-                Using cmd As New SqlCommand("SELECT BumonCode, BumonName, BumonLevel FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonCode IN ('B31', 'B32') ORDER BY BumonCode", con)
-                    Using reader As SqlDataReader = cmd.ExecuteReader()
-                        While reader.Read()
-                            stored.Add(String.Format("{0} {1} {2}", reader(0), reader(1), reader(2)))
-                        End While
-                    End Using
-                End Using
-            End Using
+            stored = Saved("B31", "B32")
         Finally
-            Using con As SqlConnection = Connection.Create("Pap05DB")
-                con.Open()
-                Using cmd As New SqlCommand("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonCode IN ('B31', 'B32')", con)
-                    cmd.ExecuteNonQuery()
-                End Using
-            End Using
+            Forget("B31", "B32")
             ClientSettings.Restore(departments, bumonKanri)
         End Try
         Assert.Empty(job.Errors)
@@ -91,9 +77,9 @@ Public Class BBmInputJobTests
                                       shown = sheet(1, 1).Text
                                       U2AcrossScreensTests.KeyToFocused(again, Keys.F12)
                                   End Sub)
-            stored = Saved("'B33', 'B34'")
+            stored = Saved("B33", "B34")
         Finally
-            Forget("'B33', 'B34'")
+            Forget("B33", "B34")
             ClientSettings.Restore(departments, bumonKanri)
         End Try
         Assert.Empty(job.Errors)
@@ -128,18 +114,19 @@ Public Class BBmInputJobTests
                                       landed = sheet.ActivePosition.Column & " " & sheet.ActiveCell.Text
                                   End Sub)
         Finally
-            Forget("'B35'")
+            Forget("B35")
             ClientSettings.Restore(departments, bumonKanri)
         End Try
         Assert.Empty(job.Errors)
         Assert.Equal("9 B35全社", landed)
     End Sub
 
-    Private Shared Function Saved(codes As String) As List(Of String)
+    ''' <summary>The departments of the given codes as saved (code, name, level), in code order</summary>
+    Private Shared Function Saved(ParamArray codes As String()) As List(Of String)
         Dim stored As New List(Of String)()
         Using con As SqlConnection = Connection.Create("Pap05DB")
             con.Open()
-            Using cmd As New SqlCommand("SELECT BumonCode, BumonName, BumonLevel FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonCode IN (" & codes & ") ORDER BY BumonCode, BumonName", con)
+            Using cmd As SqlCommand = ForCodes("SELECT BumonCode, BumonName, BumonLevel FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonCode IN ({0}) ORDER BY BumonCode, BumonName", con, codes)
                 Using reader As SqlDataReader = cmd.ExecuteReader()
                     While reader.Read()
                         stored.Add(String.Format("{0} {1} {2}", reader(0), reader(1), reader(2)))
@@ -150,16 +137,26 @@ Public Class BBmInputJobTests
         Return stored
     End Function
 
-    Private Shared Sub Forget(codes As String)
+    ''' <summary>Removes the departments of the given codes from both department tables</summary>
+    Private Shared Sub Forget(ParamArray codes As String())
         Using con As SqlConnection = Connection.Create("Pap05DB")
             con.Open()
             For Each table As String In {"M_CmmZaiKomonsakiBumonInfo", "M_CmmKomonsakiBumonInfo"}
-                Using cmd As New SqlCommand("DELETE FROM " & table & " WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonCode IN (" & codes & ")", con)
+                Using cmd As SqlCommand = ForCodes("DELETE FROM " & table & " WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonCode IN ({0})", con, codes)
                     cmd.ExecuteNonQuery()
                 End Using
             Next
         End Using
     End Sub
+
+    ''' <summary>The statement with the codes as its parameters @c0, @c1, ... in place of {0}</summary>
+    Private Shared Function ForCodes(sql As String, con As SqlConnection, codes As String()) As SqlCommand
+        Dim cmd As New SqlCommand(String.Format(sql, String.Join(", ", codes.Select(Function(c, i) "@c" & i))), con)
+        For i As Integer = 0 To codes.Length - 1
+            cmd.Parameters.AddWithValue("@c" & i, codes(i))
+        Next
+        Return cmd
+    End Function
 
     ''' <summary>Types the level (0 unless given), the code and the name into the row's cells, each as the user types into a cell.</summary>
     Private Shared Sub TypeRow(sheet As JalnorexSheetEx, row As Integer, code As String, name As String, Optional level As Integer = 0)
