@@ -276,37 +276,46 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             End Select
         End Sub
 
+        ''' <summary>Control の OnKeyDown(コントロールの KeyDown を発生させます)</summary>
+        Private Shared ReadOnly OnKeyDownMethod As Reflection.MethodInfo = GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
         ''' <summary>
         ''' ファンクションキーは、フォーカスのあるコントロールとその親が処理しなければ、ダイアログキーの処理(ProcessDialogKey。
-        ''' フォーカスの位置によってすべてのキーを処理済みにする画面があります)より前に、画面のファンクションキーとして処理します
+        ''' フォーカスの位置によってすべてのキーを処理済みにする画面があります)より前に、画面の KeyDown(KeyPreview)へ、そこで
+        ''' 処理済みにならなければフォーカスのあるコントロールの KeyDown へ渡します
         ''' </summary>
         Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
             Dim e As New KeyEventArgs(keyData)
             If e.KeyCode >= Keys.F1 AndAlso e.KeyCode <= Keys.F12 AndAlso Not e.Control AndAlso Not e.Alt Then
                 OnKeyDown(e)
+                Dim target As Control = Control.FromHandle(msg.HWnd)
+                If Not e.Handled AndAlso target IsNot Nothing AndAlso target IsNot Me AndAlso Not target.IsDisposed Then OnKeyDownMethod.Invoke(target, New Object() {e})
                 Return True
             End If
             Return MyBase.ProcessCmdKey(msg, keyData)
         End Function
 
+        ''' <summary>
+        ''' 画面の KeyDown が処理済みにしなかったファンクションキーを、画面のファンクションキーとして処理します。ファンクションキー
+        ''' 領域のある画面では処理済みにします(フォーカスのあるコントロールの KeyDown には渡りません)
+        ''' </summary>
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
-            If e.KeyCode >= Keys.F1 AndAlso e.KeyCode <= Keys.F12 AndAlso Not e.Control AndAlso Not e.Alt Then
-                Dim number As Integer = e.KeyCode - Keys.F1 + 1
-                e.Handled = True
-                If m_FunctionControls.Count > 0 Then
-                    ' 画面にファンクションキー領域がある場合は、その使用可否に従います
-                    m_FunctionControls(0).PerformFunctionKey(number, e.Shift)
-                Else
-                    RaiseFunctionKey(number, e.Shift)
-                End If
-                Return
-            End If
             If e.KeyCode = Keys.ShiftKey Then
                 For Each fc As JalnorexFunctionControl In m_FunctionControls
                     fc.IsShift = True
                 Next
             End If
             MyBase.OnKeyDown(e)
+            If Not e.Handled AndAlso e.KeyCode >= Keys.F1 AndAlso e.KeyCode <= Keys.F12 AndAlso Not e.Control AndAlso Not e.Alt Then
+                Dim number As Integer = e.KeyCode - Keys.F1 + 1
+                If m_FunctionControls.Count > 0 Then
+                    ' 画面にファンクションキー領域がある場合は、その使用可否に従います
+                    m_FunctionControls(0).PerformFunctionKey(number, e.Shift)
+                    e.Handled = True
+                Else
+                    RaiseFunctionKey(number, e.Shift)
+                End If
+            End If
         End Sub
 
         Protected Overrides Sub OnKeyUp(e As KeyEventArgs)

@@ -203,6 +203,14 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             Me.SetStyle(ControlStyles.Selectable, False)
         End Sub
 
+        ''' <summary>
+        ''' ボタンのクリックを発生させます(画面のキーがボタンを押します)。Button の PerformClick はフォーカスを取れるボタンだけを
+        ''' 押すため、フォーカスを取らないこのボタンは、表示されて使用できるときに押します
+        ''' </summary>
+        Public Shadows Sub PerformClick()
+            If Me.Visible AndAlso Me.Enabled Then Me.OnClick(EventArgs.Empty)
+        End Sub
+
         Public Property FunctionImage As Image
         Public Property ShiftImage As Image
 

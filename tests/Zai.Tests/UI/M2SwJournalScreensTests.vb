@@ -246,6 +246,36 @@ Public Class M2SwJournalScreensTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' 表示 > 日記帳's F5 opens 色分け表示, whose own keys work from its 課税区分 box: F5 puts back its initial values
+    ''' (課税区分 34), F10 closes it as its OK does; opened again, F12 closes it as キャンセル.
+    ''' </summary>
+    <Fact>
+    Public Sub TheColourDialogTakesItsFunctionKeys()
+        Dim shown As New List(Of String)()
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiSwMotochoColorSearchShiji" Then Return False
+                                    Dim kazei As Control = Field(Of Control)(f, "uclFromMotoChoKazeiKbn")
+                                    If shown.Count = 0 Then
+                                        CallByName(kazei, "DBValue", CallType.Let, DBNull.Value)
+                                        PressKey(Field(Of Control)(kazei, "txtKazeiKbn"), Keys.F5)
+                                        shown.Add(Convert.ToString(CallByName(kazei, "DBValue", CallType.Get)))
+                                    End If
+                                    PressKey(Field(Of Control)(kazei, "txtKazeiKbn"), If(shown.Count = 1, Keys.F10, Keys.F12))
+                                    shown.Add(f.DialogResult.ToString())
+                                    Return True
+                                End Function)
+        ClientSettings.Run(JournalStyle, Sub() job.Run("mnuSwShiwakeInput", Sub(journal)
+                                                                              Dim shiji As Form = PressMenu(journal, "mnuSwNikkichoInputItem")
+                                                                              BMenuJob.Press(shiji, 5)
+                                                                              BMenuJob.Press(shiji, 5)
+                                                                              shiji.Close()
+                                                                              Application.DoEvents()
+                                                                          End Sub))
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+        Assert.Equal({"34", "OK", "Cancel"}, shown.ToArray())
+    End Sub
+
     ''' <summary>表示 > 連続検索: an amount of 6,789 to 6,789 confirmed shows the voucher of that amount in the journal's input area.</summary>
     <Fact>
     Public Sub TheContinuousSearchFindsAVoucherByItsAmount()
@@ -402,6 +432,27 @@ Public Class M2SwJournalScreensTests
         Assert.Equal("5-5", months)
     End Sub
 
+    ''' <summary>02-38's month dialog: Shift+F2 in 処理月(自) pages the box's month list (the box's own KeyDown).</summary>
+    <Fact>
+    Public Sub ShiftF2PagesTheInventoryMonthList()
+        Dim rows As New List(Of Integer)()
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiSwJidoTanaoroshiTsukiShitei" Then Return False
+                                    Dim box As Control = Field(Of Control)(Field(Of Control)(f, "uclFromShoriTsuki"), "txtTsukiAppoint")
+                                    box.Focus()
+                                    Application.DoEvents()
+                                    Dim list = Application.OpenForms.OfType(Of Jalnorex.Ixvorio.Framework.UI.JalnorexGuideForm2)().Single(Function(p) p.Visible)
+                                    rows.Add(list.DgdGuide.ActivePosition.Row)
+                                    PressKey(box, Keys.F2 Or Keys.Shift)
+                                    rows.Add(list.DgdGuide.ActivePosition.Row)
+                                    Return False
+                                End Function)
+        job.Run("mnuSwJidoTanaoroshiKeisan", Sub(screen)
+                                             End Sub)
+        Assert.Equal(2, rows.Count)
+        Assert.NotEqual(rows(0), rows(1))
+    End Sub
+
     ''' <summary>
     ''' 02-38's 売上科目指定 (F3): the sales accounts dialog lists the account the calculation takes its sales from under
     ''' its headings, 511 売上高, and no more columns.
@@ -491,6 +542,20 @@ Public Class M2SwJournalScreensTests
         Loop
         Throw New ArgumentException(name)
     End Function
+
+    ''' <summary>
+    ''' A key pressed in the focused box as the message loop hands it on: first the box's command-key preprocessing
+    ''' (ProcessCmdKey, up to its form), then, if that leaves it, the box itself.
+    ''' </summary>
+    Private Shared Sub PressKey(box As Control, key As Keys)
+        box.Focus()
+        Application.DoEvents()
+        Dim down As Message = Message.Create(box.Handle, &H100, New IntPtr(CInt(key And Keys.KeyCode)), IntPtr.Zero)
+        If Not CBool(GetType(Control).GetMethod("ProcessCmdKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, New Object() {down, key})) Then
+            GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, New Object() {down})
+        End If
+        Application.DoEvents()
+    End Sub
 
     ''' <summary>Types the text into the box as a user does (the box counts as edited).</summary>
     Private Shared Sub TypeInto(c As Control, text As String)
