@@ -262,6 +262,11 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
                 Me.shtReportList.Columns(hidden).Hidden = True
             Next
             Me.shtReportList.Columns(ColumnShurui.ReportName).Width = 200
+            ' 帳票名には止まらず入力もできない。部数の列は数字だけ
+            Me.shtReportList.Columns(ColumnShurui.ReportName).CanActivate = False
+            For Each count As ColumnShurui In New ColumnShurui() {ColumnShurui.Teishutsu, ColumnShurui.Hikae, ColumnShurui.JimushoHikae, ColumnShurui.Jumen, ColumnShurui.Etc1, ColumnShurui.Etc2}
+                Me.shtReportList.Columns(count).Editor = New GrapeCity.Win.ElTabelle.Editors.NumberEditor()
+            Next
             Me.JalnorexPanel2.Controls(0).Controls.Add(Me.shtReportList)
             Me.btnAllSelect.Name = "btnAllSelect"
             Me.btnAllSelect.Text = "全選択"
@@ -341,10 +346,20 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
 #End Region
 
         ''' <summary>
-        ''' 印刷指示データの帳票を、選ばれた出力種類で出力する
+        ''' 印刷指示データの帳票を、選ばれた出力種類で出力する。各帳票は帳票一覧のその行の部数
+        ''' (提出用・控用・事務所控・重面・その他1の和)だけ出力し、0部の帳票は出力しない(一覧にない帳票は1部)
         ''' </summary>
         Public Sub ReportStartCallingAuto(ByVal info As PrintShijiDataInfo)
-            ReportOutput.Execute(Me.UserContext, info.OutputInfos, SelectedOutputSyurui, IsShowMaxPage, isManualProgressPageUp, PrintButtonVisible, TreeViewVisible)
+            Dim infos As New List(Of OutputInfoItem)()
+            For Each item As OutputInfoItem In info.OutputInfos
+                Dim row As Integer = FindReportListRow(item.ClassName)
+                If row >= 0 Then
+                    item.Busu = ReportListSheet(row, ColumnShurui.Teishutsu) + ReportListSheet(row, ColumnShurui.Hikae) + ReportListSheet(row, ColumnShurui.JimushoHikae) +
+                                ReportListSheet(row, ColumnShurui.Jumen) + ReportListSheet(row, ColumnShurui.Etc1)
+                End If
+                If item.Busu > 0 Then infos.Add(item)
+            Next
+            ReportOutput.Execute(Me.UserContext, infos, SelectedOutputSyurui, IsShowMaxPage, isManualProgressPageUp, PrintButtonVisible, TreeViewVisible)
         End Sub
 
         ''' <summary>

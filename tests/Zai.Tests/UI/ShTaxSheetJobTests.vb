@@ -1,6 +1,7 @@
 Imports System.Data.SqlClient
 Imports System.Text.RegularExpressions
 Imports Jalnorex.Ixvorio.Framework.DataAccess
+Imports Jalnorex.Ixvorio.Framework.UI
 Imports Jalnorex.Ixvorio.Zai.Fw.UI
 
 ''' <summary>
@@ -91,7 +92,7 @@ Public Class ShTaxSheetJobTests
     ''' the order of its columns (税抜取引 22,000, 消費税額等 2,200, 税込金額 24,200, 消費税額 at the national rate 1,716).</summary>
     <Fact>
     Public Sub TheCalculationSheetsRateSummaryStandsInColumns()
-        Dim text As String = PrintedAfterASaleAndAPurchase("mnuShKeisanOutput", "ZaiShKeisanKazeiHyojunOutputEditControl")
+        Dim text As String = PrintedAfterASaleAndAPurchase("mnuShKeisanOutput", "ZaiShKeisanKazeiHyojunOutputEditControl", Sub(screen) TypeCopies(screen, 16, "1~"))
         Assert.Matches(New Regex("\[y=\s*([\d.]+) x=\s*([\d.]+) [^\]]*\] TextBox ShiireKazeiZeinuki: 22,000\r?\n(?:\s*\[y=\s*\1 .*\r?\n)*?\s*\[y=\s*\1 x=\s*(?!\2 )([\d.]+) [^\]]*\] TextBox ShiireKazeiShohizei: 2,200\r?\n" &
                                  "(?:\s*\[y=\s*\1 .*\r?\n)*?\s*\[y=\s*\1 x=\s*(?!\3 )[\d.]+ [^\]]*\] TextBox ShiireKazeiZeikomiGokei: 24,200\r?\n(?:\s*\[y=\s*\1 .*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox ShiireKazeiShohizeiGokei: 1,716\r?\n"), text)
         ' The headings over the columns (a label at the value's x, above it) and the summary row's label.
@@ -101,6 +102,31 @@ Public Class ShTaxSheetJobTests
         Next
         Assert.Matches(New Regex("\[y=\s*([\d.]+) [^\]]*\] Label \w+: 課税売上対応\r?\n(?:\s*\[y=\s*\1 .*\r?\n)*?\s*\[y=\s*\1 [^\]]*\] TextBox ShiireKazeiZeinuki: 22,000\r?\n"), text)
     End Sub
+
+    ''' <summary>03-32 計算内訳表 after the same vouchers prints each sheet as many times as its row in the report list says: 課税標準額
+    ''' (row 0) with 部数 2 twice, 課税仕入明細 (row 16) with 0 not at all; Return from a 部数 goes on to the next row's 部数.</summary>
+    <Fact>
+    Public Sub TheCalculationSheetsPrintTheCopiesTheListSays()
+        Dim landed As String = Nothing
+        Dim text As String = PrintedAfterASaleAndAPurchase("mnuShKeisanOutput", "ZaiShKeisanKazeiHyojunOutputEditControl",
+                                                           Sub(screen)
+                                                               Dim list = TypeCopies(screen, 0, "2~")
+                                                               landed = list.ActivePosition.Column & "," & list.ActivePosition.Row
+                                                               TypeCopies(screen, 16, "0~")
+                                                           End Sub)
+        Assert.Equal("8,1", landed)
+        Assert.Equal(2, Regex.Matches(text, " KazeiUriagedakaGokei: 110,000\r?$", RegexOptions.Multiline).Count)
+        Assert.DoesNotMatch(New Regex(" lblTitle: 仕入明細\r?$", RegexOptions.Multiline), text)
+    End Sub
+
+    ''' <summary>Types the keys into the 部数 cell of the report list's row (03-32's rows: its sheets in GroupCode order).</summary>
+    Private Shared Function TypeCopies(screen As Form, row As Integer, keys As String) As JalnorexSheetEx
+        Dim list = DirectCast(screen.Controls.Find("shtReportList", True).Single(), JalnorexSheetEx)
+        list.Focus()
+        list.ActivePosition = New GrapeCity.Win.ElTabelle.Position(8, row)
+        J02SwJobTests.Keyboard(screen, keys)
+        Return list
+    End Function
 
     ''' <summary>03-42 証憑保存帳 after the same vouchers: F9 prints the purchase (課税仕入, 611 from 131, 22,000), not the sale.</summary>
     <Fact>
