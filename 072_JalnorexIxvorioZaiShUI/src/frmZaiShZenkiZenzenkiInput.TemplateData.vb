@@ -20,6 +20,8 @@ Partial Public Class frmZaiShZenkiZenzenkiInput
         cells.MaxRows = ItemNames.Length
         For r As Integer = 0 To ItemNames.Length - 1
             cells(0, r).Lock = True
+            ' the item is no stop of the keys: the first cell they reach is the previous period's (the KeyDown's ring)
+            cells(0, r).CanActivate = False
             cells(1, r).Lock = True
             cells(ColumnZenki, r).Editor = New NumberEditor()
             cells(ColumnZenzenki, r).Editor = New NumberEditor()

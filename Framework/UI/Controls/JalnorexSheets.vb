@@ -596,7 +596,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
                     Return True
                 End If
             ElseIf key = Keys.Tab Then
-                toControl = controller.IsMoveOnTab OrElse Not controller.IsCellMoveOnTab
+                ' Tab moves between the cells when either says so (IsMoveOnTab False: the screen's Tab ring in the sheet)
+                toControl = controller.IsMoveOnTab AndAlso Not controller.IsCellMoveOnTab
             Else
                 Return False
             End If

@@ -690,16 +690,8 @@ Namespace GrapeCity.Win.ElTabelle
 
         Private Sub View_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles View.CellClick
             If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then
-                Dim check As Editors.CheckBoxEditor = TryCast(EditorAt(e.RowIndex, e.ColumnIndex), Editors.CheckBoxEditor)
-                Dim c As Cell = If(check IsNot Nothing, GetCell(e.RowIndex, e.ColumnIndex), FindCell(e.RowIndex, e.ColumnIndex))
-                If check IsNot Nothing AndAlso IsEditable(e.RowIndex, e.ColumnIndex) Then
-                    ' the value the check box's editor gives (True/False unless it names others, 1/0 say)
-                    StoringEdit = True
-                    c.Value = If(IsChecked(c), check.FalseValue, check.TrueValue)
-                    StoringEdit = False
-                    OnCellEdited(e.RowIndex, e.ColumnIndex)
-                    OnCheckChanged(e.RowIndex, e.ColumnIndex)
-                End If
+                SwitchCheck(e.RowIndex, e.ColumnIndex)
+                Dim c As Cell = FindCell(e.RowIndex, e.ColumnIndex)
                 If TypeOf EditorAt(e.RowIndex, e.ColumnIndex) Is Editors.ButtonEditor AndAlso (c Is Nothing OrElse c.Enabled) Then
                     OnButtonClicked(e.RowIndex, e.ColumnIndex)
                 End If
@@ -707,6 +699,20 @@ Namespace GrapeCity.Win.ElTabelle
             End If
             OnClick(EventArgs.Empty)
         End Sub
+
+        ''' <summary>Switches a check box cell that takes input (by its click or Space); False for any other cell</summary>
+        Private Function SwitchCheck(ByVal row As Integer, ByVal column As Integer) As Boolean
+            Dim check As Editors.CheckBoxEditor = TryCast(EditorAt(row, column), Editors.CheckBoxEditor)
+            If check Is Nothing OrElse Not IsEditable(row, column) Then Return False
+            Dim c As Cell = GetCell(row, column)
+            ' the value the check box's editor gives (True/False unless it names others, 1/0 say)
+            StoringEdit = True
+            c.Value = If(IsChecked(c), check.FalseValue, check.TrueValue)
+            StoringEdit = False
+            OnCellEdited(row, column)
+            OnCheckChanged(row, column)
+            Return True
+        End Function
 
         Private Sub View_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles View.CellDoubleClick
             If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then OnGridCellClick(e.RowIndex, e.ColumnIndex, True)
@@ -750,6 +756,8 @@ Namespace GrapeCity.Win.ElTabelle
 
         Private Sub View_KeyDown(sender As Object, e As KeyEventArgs) Handles View.KeyDown
             OnKeyDown(e)
+            ' Space switches the current check box cell as its click does (unless a KeyDown handler took the key)
+            If Not e.Handled AndAlso e.KeyData = Keys.Space AndAlso View.CurrentCell IsNot Nothing Then e.Handled = SwitchCheck(View.CurrentCell.RowIndex, View.CurrentCell.ColumnIndex)
         End Sub
 
         Private Sub View_KeyPress(sender As Object, e As KeyPressEventArgs) Handles View.KeyPress

@@ -144,6 +144,24 @@ Public Class CMsZandakaInputTests
         Assert.True(open, "the screen closed")
     End Sub
 
+    ''' <summary>01-37: Return goes from balance to balance (the 借方/貸方 columns are locked): 50,000 typed on 現金 (111), Return,
+    ''' 70,000 typed goes into the next account's balance.</summary>
+    <Fact>
+    Public Sub ReturnGoesFromBalanceToBalance()
+        Dim shown As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuMsZandakaInput", Sub(screen)
+                                         Dim sheet = DirectCast(screen.Controls.Find("shtKamokuZandakaTsuki", True).Single(), JalnorexSheetEx)
+                                         Dim row As Integer = Enumerable.Range(0, sheet.MaxRows).First(Function(r) sheet(0, r).Text = "111")
+                                         sheet.Focus()
+                                         sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(4, row)
+                                         PMsPage01JobTests.KeyIn(screen, "50000~70000~")
+                                         shown = sheet(0, row + 1).Text & " " & sheet(4, row + 1).Text
+                                     End Sub)
+        Assert.Empty(job.Errors)
+        Assert.Equal("131 70000", shown)
+    End Sub
+
     ''' <summary>Types 50,000 as the opening balance of 現金 (111) and of 買掛金 (311) on the month sheet.</summary>
     Private Shared Sub TypeOpeningBalances(ByVal screen As Form)
         Dim sheet = DirectCast(screen.Controls.Find("shtKamokuZandakaTsuki", True).Single(), JalnorexSheetEx)

@@ -53,4 +53,32 @@ Public Class M3ShZenkiZenzenkiInputTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' 03-43 by its menu button: Tab goes from cell to cell (the screen turns the grid's Tab ring on) and from the last
+    ''' cell to 確認; the figure typed after Tab from the previous period's 課税標準額 is saved as the one before's.
+    ''' </summary>
+    <Fact>
+    Public Sub TabMovesFromCellToCellAndFromTheLastToConfirm()
+        Dim stored As Object = Nothing
+        Dim confirm As Boolean
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            job.Run("mnuShZenkiZenZenkiInput", Sub(screen)
+                                                   Dim grid = DirectCast(screen.Controls.Find("dgdZenkiZenzenkiShohizei", True).Single(), MultiRowSheet)
+                                                   grid.Focus()
+                                                   grid.ActivePosition = New MPosition(0, 2, 0)
+                                                   PMsPage01JobTests.KeyIn(screen, "1200000" & vbTab & "900000" & vbTab)
+                                                   grid.ActivePosition = grid.BottomRight
+                                                   PMsPage01JobTests.KeyIn(screen, vbTab)
+                                                   confirm = screen.Controls.Find("btnBaseAffirmation", True).Single().Focused
+                                               End Sub)
+            stored = PMsPage01JobTests.Scalar("SELECT KazeiHyojungaku FROM M_ZaiZenkiZenzenkiShohizeigaku WHERE JimushoID = '0001' AND NaibuID = 1 AND KiKbn = '3'")
+        Finally
+            PMsPage01JobTests.Exec("DELETE FROM M_ZaiZenkiZenzenkiShohizeigaku WHERE JimushoID = '0001' AND NaibuID = 1")
+        End Try
+        Assert.Empty(job.Errors)
+        Assert.Equal(900000D, CDec(stored))
+        Assert.True(confirm, "Tab on the last cell did not go to 確認")
+    End Sub
+
 End Class

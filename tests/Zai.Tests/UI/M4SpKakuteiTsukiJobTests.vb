@@ -52,6 +52,24 @@ Public Class M4SpKakuteiTsukiJobTests
         Assert.True(restored, "the month-2 flag could not be put back (later tests see month 2 closed)")
     End Sub
 
+    ''' <summary>13-40: Space on the focused check cell switches it as its click does (month 2's office cell on, then off again).</summary>
+    <Fact>
+    Public Sub SpaceSwitchesTheFocusedCheckCell()
+        Dim shown As New List(Of String)()
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuSpShiwakeKakuteiTsukiSettei", Sub(screen)
+                                                     Dim sheet = DirectCast(screen.Controls.Find("shtShiwakeKakuteiTsuki", True).Single(), GrapeCity.Win.ElTabelle.Sheet)
+                                                     sheet.Focus()
+                                                     sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(0, 1)
+                                                     For Each press As Integer In {1, 2}
+                                                         PMsPage01JobTests.KeyIn(screen, " ")
+                                                         shown.Add(sheet(0, 1).Text)
+                                                     Next
+                                                 End Sub)
+        Assert.Empty(job.Errors)
+        Assert.Equal({"Checked", "Unchecked"}, shown)
+    End Sub
+
     Private Shared Function Flag(row As DataRow, name As String) As Boolean
         Return Not IsDBNull(row(name)) AndAlso CBool(row(name))
     End Function
