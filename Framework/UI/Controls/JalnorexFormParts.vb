@@ -546,14 +546,16 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             End Set
         End Property
 
+        ''' <summary>Shown, the dialog paints its message and bar at once (the caller's work keeps the message loop from painting them
+        ''' until it ends; Mono's Refresh of the form leaves its child controls unpainted)</summary>
         Public Shadows Sub Show(ByVal owner As IWin32Window)
             MyBase.Show(owner)
-            Me.Refresh()
+            Me.Refresh() : lblMessage.Refresh() : bar.Refresh()
         End Sub
 
         Public Shadows Sub Show()
             MyBase.Show()
-            Me.Refresh()
+            Me.Refresh() : lblMessage.Refresh() : bar.Refresh()
         End Sub
 
     End Class

@@ -1,4 +1,5 @@
 Imports System.Threading
+Imports System.Drawing
 Imports Jalnorex.Ixvorio.Framework.UI
 Imports Jalnorex.Ixvorio.Zai.Fw.UI
 
@@ -50,6 +51,55 @@ Public Class M4SpNumberingRuleTests
         Assert.Empty(errors)
         Assert.True(toError, "the to-month is not marked in error")
         Assert.False(fromError, "the from-month is marked in error")
+    End Sub
+
+    ''' <summary>
+    ''' Opened by its menu button, months 4-4, 101 typed into 開始伝票番号 and a single F10 from the keyboard while that box
+    ''' has the focus: the start question comes and, answered Yes, April's two vouchers (numbers 1 and 2) are 101 and 102.
+    ''' The month checks before the question take seconds; the progress window F10 shows first has its message on the
+    ''' screen meanwhile (it stayed blank, and the screen seemed not to take the first F10).
+    ''' </summary>
+    <Fact>
+    Public Sub OneF10TypedInTheStartNumberAsksAndNumbers()
+        Dim ds As New Jalnorex.Ixvorio.Zai.Fw.Data.ZaiShiwakeDenpyoData()
+        For n As Integer = 1 To 2
+            Dim row = ds.M_ZaiShiwakeDenpyo.NewM_ZaiShiwakeDenpyoRow()
+            row.JimushoID = "0001" : row.NaibuID = 1 : row.SerialNumber = 9940 + n : row.DeleteKbn = False : row.KessanKbn = "0" : row.DenpyoNumber = n
+            row.DenpyoDate = New Date(2026, 4, n) : row.KariKamokuNaibuID = 1 : row.KashiKamokuNaibuID = 5 : row.Kingaku = 1000 : row.InputSortNumber = n
+            ds.M_ZaiShiwakeDenpyo.AddM_ZaiShiwakeDenpyoRow(row)
+        Next
+        Dim dac As New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiShiwakeDenpyoDac()
+        Dim job As New BMenuJob(Function(f) False)
+        Dim numbers As Integer()
+        Dim shown As Boolean
+        Try
+            dac.InsertInfo(ds, UserID:="zai01")
+            job.Run("mnuSpNumbering", Sub(screen)
+                                          DirectCast(screen.Controls.Find("uclFromMonth", True).Single(), ZaiFwTsukiAppointTextEditor).DBValue = 4
+                                          DirectCast(screen.Controls.Find("uclToMonth", True).Single(), ZaiFwTsukiAppointTextEditor).DBValue = 4
+                                          ' F10's first step, the progress window: its message is on the screen at once
+                                          DirectCast(screen, frmZaiFwFormBase).ShowProgress()
+                                          Dim text As Control = Application.OpenForms.OfType(Of JalnorexProgressDialog)().Last(Function(f) f.Visible).Controls.OfType(Of Label)().Single()
+                                          Dim r As Rectangle = text.RectangleToScreen(text.ClientRectangle)
+                                          Using shot As New Bitmap(r.Width, r.Height), g As Graphics = Graphics.FromImage(shot)
+                                              g.CopyFromScreen(r.Location, Point.Empty, r.Size)
+                                              shown = Enumerable.Range(0, r.Width * r.Height).Any(Function(i) shot.GetPixel(i Mod r.Width, i \ r.Width).GetBrightness() < 0.3)
+                                          End Using
+                                          DirectCast(screen, frmZaiFwFormBase).CloseProgress()
+                                          Dim box As Control = screen.Controls.Find("txtStartNo", True).Single()
+                                          BMenuJob.Type(box, "101")
+                                          Dim down As Message = Message.Create(box.Handle, &H100, New IntPtr(CInt(Keys.F10)), IntPtr.Zero)
+                                          If box.PreProcessControlMessage(down) <> PreProcessControlState.MessageProcessed Then GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {down})
+                                          Application.DoEvents()
+                                      End Sub)
+            numbers = {9941, 9942}.Select(Function(s) CType(dac.SelectInfo("0001", 1, s), Jalnorex.Ixvorio.Zai.Fw.Data.ZaiShiwakeDenpyoData).M_ZaiShiwakeDenpyo(0).DenpyoNumber).ToArray()
+        Finally
+            dac.DeleteInfo("0001", 1, 9941) : dac.DeleteInfo("0001", 1, 9942)
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.True(shown, "the progress window's message is not on the screen")
+        Assert.True(job.Messages.Count >= 1, "no question after F10")
+        Assert.Equal({101, 102}, numbers)
     End Sub
 
 End Class
