@@ -354,13 +354,17 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         End Sub
 
         ''' <summary>
-        ''' A screen closed while it held the focus: Windows activates another window, and so the screen that opened it gets
-        ''' the focus back in its active control; Mono does so only through a window manager and left the focus with no
-        ''' control, so the opening screen's keys (F10, F12 ...) reached nothing until a click. It is given back here.
+        ''' A screen closed while it held the focus: Windows activates another window, and so the nearest screen up the chain
+        ''' of openers still open (the opener, or the one under it where CloseAt closed the opener first) gets the focus back
+        ''' in its active control; Mono does so only through a window manager and left the focus with no control, so that
+        ''' screen's keys (F10, F12 ...) reached nothing until a click. It is given back here.
         ''' </summary>
         Protected Overrides Sub OnFormClosed(e As FormClosedEventArgs)
             _IsClosed = True
             Dim back As FormBase = If(Me.ContainsFocus, Me.ParentFormBase, Nothing)
+            Do While back IsNot Nothing AndAlso back.IsClosed
+                back = back.ParentFormBase
+            Loop
             MyBase.OnFormClosed(e)
             FormController.Instance.NotifyClosed(Me)
             If back IsNot Nothing AndAlso back.IsHandleCreated AndAlso Not back.IsDisposed Then back.BeginInvoke(New MethodInvoker(AddressOf back.FocusActiveControl))

@@ -219,6 +219,35 @@ Public Class M2SwJournalScreensTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' 表示 > 元帳 confirmed, then F12 on the ledger (which closes its settings screen first): the journal screen takes F12
+    ''' from the keyboard at once and closes.
+    ''' </summary>
+    <Fact>
+    Public Sub TheJournalTakesF12AfterTheLedgerClosesByF12()
+        Dim gone As Boolean
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 99505, 0, '0', 7, @p0, 1, 4321, 5, 4321, 4321)", New Date(2026, 5, 21))
+            ClientSettings.Run(JournalStyle, Sub() job.Run("mnuSwShiwakeInput", Sub(journal)
+                Dim shiji As Form = PressMenu(journal, "mnuSwMotochoInputItem")
+                TypeInto(Field(Of Control)(shiji, "uclFromMonth"), "5")
+                TypeInto(Field(Of Control)(shiji, "uclToMonth"), "5")
+                Dim account As Object = Field(Of Control)(shiji, "uclKamokuHojoCode")
+                TypeInto(Field(Of Control)(account, "txtKamokuCode"), "111")
+                Field(Of Control)(account, "txtHojoKamokuCode").Focus()
+                Dim ledger As Form = Confirm(shiji)
+                U2AcrossScreensTests.KeyToFocused(ledger, Keys.F12)
+                U2AcrossScreensTests.KeyToFocused(journal, Keys.F12)
+                gone = ledger.IsDisposed AndAlso shiji.IsDisposed AndAlso journal.IsDisposed
+            End Sub))
+        Finally
+            Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99505")
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+        Assert.True(gone, "F12 did not reach the journal screen after the ledger closed")
+    End Sub
+
     ''' <summary>表示 > 日記帳: 1 to 31 May confirmed open the day book listing the month's voucher.</summary>
     <Fact>
     Public Sub TheDayBookListsTheVouchersOfTheChosenMonth()
