@@ -780,6 +780,16 @@ Namespace GrapeCity.Win.ElTabelle
             If View.CurrentCell IsNot Nothing Then
                 m_LastRow = View.CurrentCell.RowIndex : m_LastColumn = View.CurrentCell.ColumnIndex
             End If
+            MyBase.OnEnter(e)
+        End Sub
+
+        ''' <summary>The grid is entered with its view: after the box left has lost the focus (and raised its KeyExit)</summary>
+        Protected Overrides Sub OnEnter(e As EventArgs)
+        End Sub
+
+        ''' <summary>The grid gets the focus with its view</summary>
+        Private Sub View_GotFocus(sender As Object, e As EventArgs) Handles View.GotFocus
+            OnGotFocus(e)
         End Sub
 
         Private Sub View_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs) Handles View.EditingControlShowing

@@ -115,6 +115,31 @@ Public Class M3CfChoseiKamokuInputTests
     End Sub
 
     ''' <summary>
+    ''' 08-42: 01 and Return in 調整入力区分 go into the grid, where 行追加 (F6) adds a row at once; 70 Return CHOSEI3 Return
+    ''' fill it and 終了 saves it as 0070 CHOSEI3, the first row (0005 CHOSEI0) kept.
+    ''' </summary>
+    <Fact>
+    Public Sub F6AfterReturnFromTheCategoryAddsTheRowTyped()
+        Dim job As New BMenuJob(Function(f) False)
+        Dim named As String = "SELECT ChoseiKamokuName FROM M_ZaiCFChoseiKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChoseiInputKbn = '01' AND ChoseiKamokuCode = @p0"
+        Try
+            Db.Exec("INSERT INTO M_ZaiCFChoseiKamoku (JimushoID, NaibuID, ChoseiInputKbn, ChoseiKamokuNaibuID, DisplayOrder, ChoseiKamokuCode, ChoseiKamokuName, ChoseiKamokuKbn, DeleteKahiKbn, Biko, Kingaku) VALUES ('0001', 1, '01', 9846, 0, '0005', N'CHOSEI0', '1', 1, '', 0)")
+            CCfCashFlowOn.Run("1", Sub() job.Run("mnuCfChoseiKamokuInput", Sub(screen)
+                                                                                DirectCast(screen.Controls.Find("txtChoseiKbn", True).Single(), TextBoxBase).SelectAll()
+                                                                                PMsPage01JobTests.KeyIn(screen, "01~")
+                                                                                BMenuJob.Press(screen, 6)
+                                                                                PMsPage01JobTests.KeyIn(screen, "70~CHOSEI3~")
+                                                                                BMenuJob.Press(screen, 12)
+                                                                            End Sub))
+            Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+            Assert.Equal("CHOSEI0", Db.Scalar(named, "0005"))
+            Assert.Equal("CHOSEI3", Db.Scalar(named, "0070"))
+        Finally
+            Db.Exec("DELETE FROM M_ZaiCFChoseiKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChoseiKamokuCode IN ('0005', '0070')")
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' 出力指示 (F9) of 08-42 from its menu button: the print dialog's PDF and 印刷 (F9) print the adjustment account
     ''' list (ZaiCfChoseiKamokuOutputEdit, which no part held): the test's account by its category, name and kind (入力).
     ''' </summary>
