@@ -780,11 +780,17 @@ Namespace GrapeCity.Win.ElTabelle
             If View.CurrentCell IsNot Nothing Then
                 m_LastRow = View.CurrentCell.RowIndex : m_LastColumn = View.CurrentCell.ColumnIndex
             End If
-            MyBase.OnEnter(e)
+            If m_EnterPending Then
+                m_EnterPending = False
+                MyBase.OnEnter(e)
+            End If
         End Sub
 
-        ''' <summary>The grid is entered with its view: after the box left has lost the focus (and raised its KeyExit)</summary>
+        ''' <summary>Entered by a key while the box left still has the focus, the grid tells it with its view: once that box has lost the focus (and raised its KeyExit)</summary>
+        Private m_EnterPending As Boolean
         Protected Overrides Sub OnEnter(e As EventArgs)
+            m_EnterPending = Not View.ContainsFocus
+            If Not m_EnterPending Then MyBase.OnEnter(e)
         End Sub
 
         ''' <summary>The grid gets the focus with its view</summary>
