@@ -264,7 +264,7 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
             Me.shtReportList.Columns(ColumnShurui.ReportName).Width = 200
             ' 帳票名には止まらず入力もできない。部数の列は数字だけ
             Me.shtReportList.Columns(ColumnShurui.ReportName).CanActivate = False
-            For Each count As ColumnShurui In New ColumnShurui() {ColumnShurui.Teishutsu, ColumnShurui.Hikae, ColumnShurui.JimushoHikae, ColumnShurui.Jumen, ColumnShurui.Etc1, ColumnShurui.Etc2}
+            For Each count As ColumnShurui In New ColumnShurui() {ColumnShurui.Teishutsu, ColumnShurui.Hikae, ColumnShurui.JimushoHikae, ColumnShurui.Jumen, ColumnShurui.Etc1}
                 Me.shtReportList.Columns(count).Editor = New GrapeCity.Win.ElTabelle.Editors.NumberEditor()
             Next
             Me.JalnorexPanel2.Controls(0).Controls.Add(Me.shtReportList)
