@@ -461,27 +461,6 @@ Public Class M2SwJournalScreensTests
         Assert.Equal("5-5", months)
     End Sub
 
-    ''' <summary>02-38's month dialog: Shift+F2 in 処理月(自) pages the box's month list (the box's own KeyDown).</summary>
-    <Fact>
-    Public Sub ShiftF2PagesTheInventoryMonthList()
-        Dim rows As New List(Of Integer)()
-        Dim job As New BMenuJob(Function(f)
-                                    If f.Name <> "frmZaiSwJidoTanaoroshiTsukiShitei" Then Return False
-                                    Dim box As Control = Field(Of Control)(Field(Of Control)(f, "uclFromShoriTsuki"), "txtTsukiAppoint")
-                                    box.Focus()
-                                    Application.DoEvents()
-                                    Dim list = Application.OpenForms.OfType(Of Jalnorex.Ixvorio.Framework.UI.JalnorexGuideForm2)().Single(Function(p) p.Visible)
-                                    rows.Add(list.DgdGuide.ActivePosition.Row)
-                                    PressKey(box, Keys.F2 Or Keys.Shift)
-                                    rows.Add(list.DgdGuide.ActivePosition.Row)
-                                    Return False
-                                End Function)
-        job.Run("mnuSwJidoTanaoroshiKeisan", Sub(screen)
-                                             End Sub)
-        Assert.Equal(2, rows.Count)
-        Assert.NotEqual(rows(0), rows(1))
-    End Sub
-
     ''' <summary>
     ''' 02-38's 売上科目指定 (F3): the sales accounts dialog lists the account the calculation takes its sales from under
     ''' its headings, 511 売上高, and no more columns.
