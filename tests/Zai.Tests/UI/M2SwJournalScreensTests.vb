@@ -555,7 +555,7 @@ Public Class M2SwJournalScreensTests
     ''' A key pressed in the focused box as the message loop hands it on: first the box's command-key preprocessing
     ''' (ProcessCmdKey, up to its form), then, if that leaves it, the box itself.
     ''' </summary>
-    Private Shared Sub PressKey(box As Control, key As Keys)
+    Friend Shared Sub PressKey(box As Control, key As Keys)
         box.Focus()
         Application.DoEvents()
         Dim down As Message = Message.Create(box.Handle, &H100, New IntPtr(CInt(key And Keys.KeyCode)), IntPtr.Zero)

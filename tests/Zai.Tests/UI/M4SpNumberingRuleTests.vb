@@ -88,9 +88,7 @@ Public Class M4SpNumberingRuleTests
                                           DirectCast(screen, frmZaiFwFormBase).CloseProgress()
                                           Dim box As Control = screen.Controls.Find("txtStartNo", True).Single()
                                           BMenuJob.Type(box, "101")
-                                          Dim down As Message = Message.Create(box.Handle, &H100, New IntPtr(CInt(Keys.F10)), IntPtr.Zero)
-                                          If box.PreProcessControlMessage(down) <> PreProcessControlState.MessageProcessed Then GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {down})
-                                          Application.DoEvents()
+                                          M2SwJournalScreensTests.PressKey(box, Keys.F10)
                                       End Sub)
             numbers = {9941, 9942}.Select(Function(s) CType(dac.SelectInfo("0001", 1, s), Jalnorex.Ixvorio.Zai.Fw.Data.ZaiShiwakeDenpyoData).M_ZaiShiwakeDenpyo(0).DenpyoNumber).ToArray()
         Finally
