@@ -81,7 +81,8 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
             Zasshi = Etc1
             ''' <summary>出力指示の種類（PrintShijiShurui の値）: その他2</summary>
             PrintShijiShurui = Etc2
-            mSort = SortNo
+            ''' <summary>帳票を選んだか（部数、0は未選択）: その他1</summary>
+            mSort = Etc1
         End Enum
 
         ''' <summary>帳票一覧の出力指示の種類（ColumnShurui.PrintShijiShurui の列の値）</summary>
@@ -480,9 +481,10 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
             End Get
         End Property
 
-        ''' <summary>帳票一覧の row 行目の列の値（部数など、空は0）</summary>
+        ''' <summary>帳票一覧の row 行目の列の値（部数など、空は0）。入力中の部数は、その入力を終えてから読みます</summary>
         Public Property ReportListSheet(ByVal row As Integer, ByVal column As ColumnShurui) As Integer
             Get
+                If shtReportList.EditState Then shtReportList.EditState = False
                 Dim value As Object = shtReportList(CInt(column), row).Value
                 Dim result As Integer
                 If value Is Nothing OrElse IsDBNull(value) OrElse Not Integer.TryParse(Convert.ToString(value), result) Then

@@ -491,4 +491,21 @@ Public Class J06KbJobTests
         Assert.True(open)
     End Sub
 
+    ''' <summary>06-45 with 0 typed into the list's 部数 and F9 pressed in the cell: 印刷する帳表を指定してください。 and no book asked for.</summary>
+    <Fact>
+    Public Sub LocalBenchmarkWithNoCopiesAsksForAReport()
+        Dim said As String() = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuKbLocalBenchmark", Sub(screen)
+                                           Dim list = CType(screen, Jalnorex.Ixvorio.Zai.Fw.Report.frmZaiFwPrintShijiBase).ReportListSheet
+                                           list.Focus()
+                                           list.ActivePosition = New GrapeCity.Win.ElTabelle.Position(8, 0)
+                                           J02SwJobTests.Keyboard(screen, "0")
+                                           U2AcrossScreensTests.KeyToFocused(screen, Keys.F9)
+                                           said = job.Messages.ToArray()
+                                       End Sub)
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal({"OK 印刷する帳表を指定してください。"}, said)
+    End Sub
+
 End Class

@@ -104,15 +104,17 @@ Public Class ShTaxSheetJobTests
     End Sub
 
     ''' <summary>03-32 計算内訳表 after the same vouchers prints each sheet as many times as its row in the report list says: 課税標準額
-    ''' (row 0) with 部数 2 twice, 課税仕入明細 (row 16) with 0 not at all; Return from a 部数 goes on to the next row's 部数.</summary>
+    ''' (row 0) with 部数 2 twice (3 and Return, then 2 typed and F9 pressed at once), 課税仕入明細 (row 16) with 0 not at all; Return
+    ''' from a 部数 goes on to the next row's 部数.</summary>
     <Fact>
     Public Sub TheCalculationSheetsPrintTheCopiesTheListSays()
         Dim landed As String = Nothing
         Dim text As String = PrintedAfterASaleAndAPurchase("mnuShKeisanOutput", "ZaiShKeisanKazeiHyojunOutputEditControl",
                                                            Sub(screen)
-                                                               Dim list = TypeCopies(screen, 0, "2~")
+                                                               Dim list = TypeCopies(screen, 0, "3~")
                                                                landed = list.ActivePosition.Column & "," & list.ActivePosition.Row
                                                                TypeCopies(screen, 16, "0~")
+                                                               TypeCopies(screen, 0, "2")
                                                            End Sub)
         Assert.Equal("8,1", landed)
         Assert.Equal(2, Regex.Matches(text, " KazeiUriagedakaGokei: 110,000\r?$", RegexOptions.Multiline).Count)
