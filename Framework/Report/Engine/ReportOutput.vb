@@ -35,7 +35,10 @@ Namespace Jalnorex.Ixvorio.Framework.Report.Engine
                 If String.IsNullOrEmpty(document.Name) Then
                     document.Name = info.ClassName
                 End If
+                Dim customize As Object = info.Customize
                 For copy As Integer = 1 To Math.Max(1, info.Busu)
+                    ' 部数ごとに、編集クラスが差し替える前の帳票データから作る
+                    info.Customize = customize
                     If TypeOf edit Is AREditBase Then
                         Dim rpt As AREditBase = DirectCast(If(copy = 1, edit, CreateEdit(editName)), AREditBase)
                         rpt.UserContext = info.UserContext

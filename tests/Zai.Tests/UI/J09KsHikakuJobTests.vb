@@ -61,4 +61,17 @@ Public Class J09KsHikakuJobTests
         End If
     End Sub
 
+    ''' <summary>09-51 for April to May, 累計 (May holds April's sale), 部数 2 typed in the report list: the whole report twice, its months 4, 5, 4, 5.</summary>
+    <Fact>
+    Public Sub SankiHikakuCopiesRepeatEveryMonth()
+        Dim result = J02GtOutputJobTests.Print("mnuKsSankiHikakuSonnekiOutput", "ZaiKsSankiHikakuSonnekiOutputEditControl", "uclFromOutputMonth uclToOutputMonth",
+                                               Sub(screen)
+                                                   DirectCast(screen.Controls.Find("uclToOutputMonth", True).Single(), Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor).Value = 5
+                                                   DirectCast(screen.Controls.Find("optOutputKingaku1", True).Single(), RadioButton).Checked = True
+                                                   ShTaxSheetJobTests.TypeCopies(screen, 0, "2~")
+                                               End Sub)
+        Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Errors.Concat(result.Messages)))
+        Assert.Equal("4,5,4,5", String.Join(",", Regex.Matches(result.Text, "txtKikan: \S+　令和\d+年(\d+)月").Cast(Of Match)().Select(Function(m) m.Groups(1).Value)))
+    End Sub
+
 End Class

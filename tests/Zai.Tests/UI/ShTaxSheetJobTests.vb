@@ -120,7 +120,7 @@ Public Class ShTaxSheetJobTests
     End Sub
 
     ''' <summary>Types the keys into the 部数 cell of the report list's row (03-32's rows: its sheets in GroupCode order).</summary>
-    Private Shared Function TypeCopies(screen As Form, row As Integer, keys As String) As JalnorexSheetEx
+    Friend Shared Function TypeCopies(screen As Form, row As Integer, keys As String) As JalnorexSheetEx
         Dim list = DirectCast(screen.Controls.Find("shtReportList", True).Single(), JalnorexSheetEx)
         list.Focus()
         list.ActivePosition = New GrapeCity.Win.ElTabelle.Position(8, row)
