@@ -70,6 +70,18 @@ Imports Jalnorex.Ixvorio.Framework.Library.Attribute
         If directed AndAlso (container Is Nothing OrElse container.ActiveControl Is Me) Then Me.SelectNextControl(Nothing, forward, True, True, False)
     End Sub
 
+    ''' <summary>
+    ''' Takes the focus as Windows does when its active control is not its own: where another control's Validating cancelled
+    ''' the move to this control's first box, Mono's ActiveControl setter left that control's box here, and Mono's WM_SETFOCUS
+    ''' then activates it again and throws. Windows holds no such control: it is dropped, and the first box takes the focus.
+    ''' </summary>
+    Protected Overrides Sub WndProc(ByRef m As Message)
+        If m.Msg = &H7 AndAlso Me.ActiveControl IsNot Nothing AndAlso Not Me.Contains(Me.ActiveControl) Then
+            GetType(ContainerControl).GetField("active_control", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.SetValue(Me, Nothing)
+        End If
+        MyBase.WndProc(m)
+    End Sub
+
     Private Sub SetGuidePositionID(ByVal TargetControl As Control)
         ' Each step prepends, so the ID reads outermost first: panel pnlA inside user control ucB
         ' gives "ucBpnlA". The walk stops at the first parent that is not a UserControl.

@@ -127,6 +127,44 @@ Public Class CMsHojoKamokuInputTests
     End Sub
 
     ''' <summary>
+    ''' 01-33's F9 (補助科目一覧表) with 131's sub-account 001: 999 typed into 科目範囲(自) and F9 refused, 131 picked in the
+    ''' account guide that opens stands in 自 with no exception, and F12, F12 leave the menu shown.
+    ''' </summary>
+    <Fact>
+    Public Sub AnAccountPickedAfterARefusedRangeCodeKeepsTheScreenWorking()
+        Dim start As Date = Date.Now.AddMinutes(-1)
+        Dim picked As String = Nothing
+        Dim menuShown As Boolean
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name <> "frmZaiMsHojoKamokuOutput" Then Return False
+                                    Dim from As Control = f.Controls.Find("uclFromKamokuCode", True).Single()
+                                    BMenuJob.Type(from.Controls.Find("txtKamokuCode", True).Single(), "999")
+                                    BMenuJob.Press(f, 9)
+                                    FtScreen.PickFromGuide("131")
+                                    picked = from.Text
+                                    BMenuJob.Press(f, 12)
+                                    Return True
+                                End Function)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                Exec(con, "UPDATE M_ZaiKanjoKamoku SET HojoShiyoKbn = 1 WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuNaibuID = @p0", KamokuNaibuID)
+                Exec(con, "INSERT INTO M_ZaiHojoKamoku (JimushoID, NaibuID, KamokuNaibuID, HojoCode, HojoNaibuID, HojoName, HyojiName, KazeiKbn, ZeirituKbn, ZeiritsuHenkoKbn, InputKbn, SeikyuKbn, DeleteKbn, LastUpdateUserID, LastUpdateTime) VALUES ('0001', 1, @p0, '001', 1, 'テスト補助', 'テスト補助', 0, '0', '0', '0', '2', 0, 'zai01', '2026-04-01')", KamokuNaibuID)
+                job.Run("mnuMsHojoKamokuInput", Sub(screen)
+                                                    BMenuJob.Press(screen, 9)
+                                                    BMenuJob.Press(screen, 12)
+                                                    menuShown = Application.OpenForms.OfType(Of Jalnorex.Ixvorio.Zai.Fw.UI.frmZaiFwMenu)().Single().Visible
+                                                End Sub)
+            Finally
+                PutBack(con, start)
+            End Try
+        End Using
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("131", picked)
+        Assert.True(menuShown, "the menu is hidden")
+    End Sub
+
+    ''' <summary>
     ''' 01-32 then 01-33: 131 given the tax kind 99 (未確定, whose sub-accounts carry their own) by a pick in its 課税種別 guide and
     ''' saved by 確認; in 01-33 a sub-account typed with the tax kind 10 and printed by F9 (PDF): the list prints on the
     ''' sub-account's line the tax values its grid shows (課税区分, 税率, 税率変更, 入力, 請求; the grid's "code:" left off).
