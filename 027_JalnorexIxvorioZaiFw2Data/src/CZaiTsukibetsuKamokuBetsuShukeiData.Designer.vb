@@ -555,7 +555,7 @@ Partial Public Class CZaiTsukibetsuKamokuBetsuShukeiData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiTsukibetsuKamokuBetsuShukeiRow(ByVal Tsukisu As Integer, ByVal BumonNaibuID As Integer, ByVal DenpyoCount As Integer, ByVal KariHojoCount As Integer, ByVal KashiHojoCount As Integer, ByVal SoGokei As Decimal, ByVal Kamoku1KariHassei As String, ByVal Kamoku1KashiHassei As String, ByVal Kamoku1Sogokei As Decimal, ByVal Kamoku2KariHassei As String, ByVal Kamoku2KashiHassei As String, ByVal Kamoku2Sogokei As Decimal, ByVal Kamoku3KariHassei As String, ByVal Kamoku3KashiHassei As String, ByVal Kamoku3Sogokei As Decimal, ByVal Kamoku4KariHassei As String, ByVal Kamoku4KashiHassei As String, ByVal Kamoku4Sogokei As Decimal, ByVal Kamoku5KariHassei As String, ByVal Kamoku5KashiHassei As String, ByVal Kamoku5Sogokei As Decimal) As C_ZaiTsukibetsuKamokuBetsuShukeiRow
+        Public Overloads Function AddC_ZaiTsukibetsuKamokuBetsuShukeiRow(ByVal Tsukisu As Integer, ByVal BumonNaibuID As Integer, ByVal DenpyoCount As Integer, ByVal KariHojoCount As Integer, ByVal KashiHojoCount As Integer, ByVal SoGokei As Decimal, ByVal Kamoku1KariHassei As Decimal, ByVal Kamoku1KashiHassei As Decimal, ByVal Kamoku1Sogokei As Decimal, ByVal Kamoku2KariHassei As Decimal, ByVal Kamoku2KashiHassei As Decimal, ByVal Kamoku2Sogokei As Decimal, ByVal Kamoku3KariHassei As Decimal, ByVal Kamoku3KashiHassei As Decimal, ByVal Kamoku3Sogokei As Decimal, ByVal Kamoku4KariHassei As Decimal, ByVal Kamoku4KashiHassei As Decimal, ByVal Kamoku4Sogokei As Decimal, ByVal Kamoku5KariHassei As Decimal, ByVal Kamoku5KashiHassei As Decimal, ByVal Kamoku5Sogokei As Decimal) As C_ZaiTsukibetsuKamokuBetsuShukeiRow
             Dim rowC_ZaiTsukibetsuKamokuBetsuShukeiRow As C_ZaiTsukibetsuKamokuBetsuShukeiRow = CType(Me.NewRow,C_ZaiTsukibetsuKamokuBetsuShukeiRow)
             Dim columnValuesArray() As Object = New Object() {Tsukisu, BumonNaibuID, DenpyoCount, KariHojoCount, KashiHojoCount, SoGokei, Kamoku1KariHassei, Kamoku1KashiHassei, Kamoku1Sogokei, Kamoku2KariHassei, Kamoku2KashiHassei, Kamoku2Sogokei, Kamoku3KariHassei, Kamoku3KashiHassei, Kamoku3Sogokei, Kamoku4KariHassei, Kamoku4KashiHassei, Kamoku4Sogokei, Kamoku5KariHassei, Kamoku5KashiHassei, Kamoku5Sogokei}
             rowC_ZaiTsukibetsuKamokuBetsuShukeiRow.ItemArray = columnValuesArray
@@ -618,33 +618,33 @@ Partial Public Class CZaiTsukibetsuKamokuBetsuShukeiData
             MyBase.Columns.Add(Me.columnKashiHojoCount)
             Me.columnSoGokei = New Global.System.Data.DataColumn("SoGokei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSoGokei)
-            Me.columnKamoku1KariHassei = New Global.System.Data.DataColumn("Kamoku1KariHassei", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKamoku1KariHassei = New Global.System.Data.DataColumn("Kamoku1KariHassei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamoku1KariHassei)
-            Me.columnKamoku1KashiHassei = New Global.System.Data.DataColumn("Kamoku1KashiHassei", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKamoku1KashiHassei = New Global.System.Data.DataColumn("Kamoku1KashiHassei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamoku1KashiHassei)
             Me.columnKamoku1Sogokei = New Global.System.Data.DataColumn("Kamoku1Sogokei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamoku1Sogokei)
-            Me.columnKamoku2KariHassei = New Global.System.Data.DataColumn("Kamoku2KariHassei", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKamoku2KariHassei = New Global.System.Data.DataColumn("Kamoku2KariHassei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamoku2KariHassei)
-            Me.columnKamoku2KashiHassei = New Global.System.Data.DataColumn("Kamoku2KashiHassei", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKamoku2KashiHassei = New Global.System.Data.DataColumn("Kamoku2KashiHassei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamoku2KashiHassei)
             Me.columnKamoku2Sogokei = New Global.System.Data.DataColumn("Kamoku2Sogokei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamoku2Sogokei)
-            Me.columnKamoku3KariHassei = New Global.System.Data.DataColumn("Kamoku3KariHassei", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKamoku3KariHassei = New Global.System.Data.DataColumn("Kamoku3KariHassei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamoku3KariHassei)
-            Me.columnKamoku3KashiHassei = New Global.System.Data.DataColumn("Kamoku3KashiHassei", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKamoku3KashiHassei = New Global.System.Data.DataColumn("Kamoku3KashiHassei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamoku3KashiHassei)
             Me.columnKamoku3Sogokei = New Global.System.Data.DataColumn("Kamoku3Sogokei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamoku3Sogokei)
-            Me.columnKamoku4KariHassei = New Global.System.Data.DataColumn("Kamoku4KariHassei", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKamoku4KariHassei = New Global.System.Data.DataColumn("Kamoku4KariHassei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamoku4KariHassei)
-            Me.columnKamoku4KashiHassei = New Global.System.Data.DataColumn("Kamoku4KashiHassei", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKamoku4KashiHassei = New Global.System.Data.DataColumn("Kamoku4KashiHassei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamoku4KashiHassei)
             Me.columnKamoku4Sogokei = New Global.System.Data.DataColumn("Kamoku4Sogokei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamoku4Sogokei)
-            Me.columnKamoku5KariHassei = New Global.System.Data.DataColumn("Kamoku5KariHassei", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKamoku5KariHassei = New Global.System.Data.DataColumn("Kamoku5KariHassei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamoku5KariHassei)
-            Me.columnKamoku5KashiHassei = New Global.System.Data.DataColumn("Kamoku5KashiHassei", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnKamoku5KashiHassei = New Global.System.Data.DataColumn("Kamoku5KashiHassei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamoku5KashiHassei)
             Me.columnKamoku5Sogokei = New Global.System.Data.DataColumn("Kamoku5Sogokei", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKamoku5Sogokei)
@@ -943,10 +943,10 @@ Partial Public Class CZaiTsukibetsuKamokuBetsuShukeiData
             End Set
         End Property
         
-        Public Property Kamoku1KariHassei() As String
+        Public Property Kamoku1KariHassei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukibetsuKamokuBetsuShukei.Kamoku1KariHasseiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiTsukibetsuKamokuBetsuShukei.Kamoku1KariHasseiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukibetsuKamokuBetsuShukei' にある列 'Kamoku1KariHassei' の値は DBNull です。", e)
                 End Try
@@ -967,10 +967,10 @@ Partial Public Class CZaiTsukibetsuKamokuBetsuShukeiData
             End Set
         End Property
         
-        Public Property Kamoku1KashiHassei() As String
+        Public Property Kamoku1KashiHassei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukibetsuKamokuBetsuShukei.Kamoku1KashiHasseiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiTsukibetsuKamokuBetsuShukei.Kamoku1KashiHasseiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukibetsuKamokuBetsuShukei' にある列 'Kamoku1KashiHassei' の値は DBNull です。", e)
                 End Try
@@ -1015,10 +1015,10 @@ Partial Public Class CZaiTsukibetsuKamokuBetsuShukeiData
             End Set
         End Property
         
-        Public Property Kamoku2KariHassei() As String
+        Public Property Kamoku2KariHassei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukibetsuKamokuBetsuShukei.Kamoku2KariHasseiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiTsukibetsuKamokuBetsuShukei.Kamoku2KariHasseiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukibetsuKamokuBetsuShukei' にある列 'Kamoku2KariHassei' の値は DBNull です。", e)
                 End Try
@@ -1039,10 +1039,10 @@ Partial Public Class CZaiTsukibetsuKamokuBetsuShukeiData
             End Set
         End Property
         
-        Public Property Kamoku2KashiHassei() As String
+        Public Property Kamoku2KashiHassei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukibetsuKamokuBetsuShukei.Kamoku2KashiHasseiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiTsukibetsuKamokuBetsuShukei.Kamoku2KashiHasseiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukibetsuKamokuBetsuShukei' にある列 'Kamoku2KashiHassei' の値は DBNull です。", e)
                 End Try
@@ -1087,10 +1087,10 @@ Partial Public Class CZaiTsukibetsuKamokuBetsuShukeiData
             End Set
         End Property
         
-        Public Property Kamoku3KariHassei() As String
+        Public Property Kamoku3KariHassei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukibetsuKamokuBetsuShukei.Kamoku3KariHasseiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiTsukibetsuKamokuBetsuShukei.Kamoku3KariHasseiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukibetsuKamokuBetsuShukei' にある列 'Kamoku3KariHassei' の値は DBNull です。", e)
                 End Try
@@ -1111,10 +1111,10 @@ Partial Public Class CZaiTsukibetsuKamokuBetsuShukeiData
             End Set
         End Property
         
-        Public Property Kamoku3KashiHassei() As String
+        Public Property Kamoku3KashiHassei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukibetsuKamokuBetsuShukei.Kamoku3KashiHasseiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiTsukibetsuKamokuBetsuShukei.Kamoku3KashiHasseiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukibetsuKamokuBetsuShukei' にある列 'Kamoku3KashiHassei' の値は DBNull です。", e)
                 End Try
@@ -1159,10 +1159,10 @@ Partial Public Class CZaiTsukibetsuKamokuBetsuShukeiData
             End Set
         End Property
         
-        Public Property Kamoku4KariHassei() As String
+        Public Property Kamoku4KariHassei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukibetsuKamokuBetsuShukei.Kamoku4KariHasseiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiTsukibetsuKamokuBetsuShukei.Kamoku4KariHasseiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukibetsuKamokuBetsuShukei' にある列 'Kamoku4KariHassei' の値は DBNull です。", e)
                 End Try
@@ -1183,10 +1183,10 @@ Partial Public Class CZaiTsukibetsuKamokuBetsuShukeiData
             End Set
         End Property
         
-        Public Property Kamoku4KashiHassei() As String
+        Public Property Kamoku4KashiHassei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukibetsuKamokuBetsuShukei.Kamoku4KashiHasseiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiTsukibetsuKamokuBetsuShukei.Kamoku4KashiHasseiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukibetsuKamokuBetsuShukei' にある列 'Kamoku4KashiHassei' の値は DBNull です。", e)
                 End Try
@@ -1231,10 +1231,10 @@ Partial Public Class CZaiTsukibetsuKamokuBetsuShukeiData
             End Set
         End Property
         
-        Public Property Kamoku5KariHassei() As String
+        Public Property Kamoku5KariHassei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukibetsuKamokuBetsuShukei.Kamoku5KariHasseiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiTsukibetsuKamokuBetsuShukei.Kamoku5KariHasseiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukibetsuKamokuBetsuShukei' にある列 'Kamoku5KariHassei' の値は DBNull です。", e)
                 End Try
@@ -1255,10 +1255,10 @@ Partial Public Class CZaiTsukibetsuKamokuBetsuShukeiData
             End Set
         End Property
         
-        Public Property Kamoku5KashiHassei() As String
+        Public Property Kamoku5KashiHassei() As Decimal
             Get
                 Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(Me(Me.tableC_ZaiTsukibetsuKamokuBetsuShukei.Kamoku5KashiHasseiColumn.ColumnName))
+                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiTsukibetsuKamokuBetsuShukei.Kamoku5KashiHasseiColumn.ColumnName))
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiTsukibetsuKamokuBetsuShukei' にある列 'Kamoku5KashiHassei' の値は DBNull です。", e)
                 End Try

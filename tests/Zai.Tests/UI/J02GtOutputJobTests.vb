@@ -52,6 +52,30 @@ Public Class J02GtOutputJobTests
         Assert.Matches(New Regex("Kingaku\(\d+\): +121,000"), result.Text)
     End Sub
 
+    ''' <summary>02-51 with April's cash vouchers, 支払手数料 20,000 paid from 現金 and 現金 5,000 from 売上高: 入金合計 5,000 and
+    ''' 出金合計 20,000, the cash account's debit and credit sums.</summary>
+    <Fact>
+    Public Sub JournalDayBookTotalsTheCashReceivedAndPaid()
+        Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                For Each voucher In {(SerialNumber + 7, 7, 1, 20000), (SerialNumber + 8, 1, 5, 5000)}
+                    Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
+                              "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
+                              "VALUES ('0001', 1, @p0, 0, '0', 907, @p1, @p2, 0, @p4, @p4, 0, 0, '0', '0', 0, '2', @p3, 0, @p4, @p4, 0, 0, '0', '0', 0, '2', @p4, N'J02現金', 0, 1)",
+                         voucher.Item1, New Date(2026, 4, 12), voucher.Item2, voucher.Item3, voucher.Item4)
+                Next
+                result = Print("mnuGtShiwakeNikkichoOutput", "ZaiGtShiwakeNikkichoOutputEdit")
+            Finally
+                Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (@p0, @p1)", SerialNumber + 7, SerialNumber + 8)
+            End Try
+        End Using
+        Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Errors.Concat(result.Messages)))
+        Assert.Matches(New Regex("入金合計\r?\n.*Kingaku\(\d+\): +5,000\r?\n"), result.Text)
+        Assert.Matches(New Regex("出金合計\r?\n.*Kingaku\(\d+\): +20,000\r?\n"), result.Text)
+    End Sub
+
     ''' <summary>02-57 出納帳 with 範囲指定 131 to 131 (typed, Enter through the boxes: an empty 至 takes the 自): 普通預金's 預金出納帳 with the voucher.</summary>
     <Fact>
     Public Sub CashBookPrintsTheVoucher()
