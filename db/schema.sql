@@ -4897,7 +4897,6 @@ CREATE TABLE [M_ZaiZeiritsu] (
     [ZeiritsuInputNo] nvarchar(20) NULL,
     [DisplayKbn] bit NULL,
     [SelectDisplayKbn] bit NULL,
-    [ShohizeiritsuNaibuID] int NULL,
     [RowVersion] timestamp,
     [LastUpdateUserID] nvarchar(20) NULL,
     [LastUpdateTime] datetime NULL,

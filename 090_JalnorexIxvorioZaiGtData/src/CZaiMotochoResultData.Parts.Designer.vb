@@ -446,8 +446,6 @@ Partial Public Class CZaiMotochoResultData
         
         Private columnBumonProjectNaibuID As Global.System.Data.DataColumn
         
-        Private columnShohizeiritsuNaibuID As Global.System.Data.DataColumn
-        
         Private columnCurrentBlock As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -472,8 +470,6 @@ Partial Public Class CZaiMotochoResultData
             MyBase.Columns.Add(Me.columnShiwakeInputUmu)
             Me.columnBumonProjectNaibuID = New Global.System.Data.DataColumn("BumonProjectNaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBumonProjectNaibuID)
-            Me.columnShohizeiritsuNaibuID = New Global.System.Data.DataColumn("ShohizeiritsuNaibuID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnShohizeiritsuNaibuID)
             Me.columnCurrentBlock = New Global.System.Data.DataColumn("CurrentBlock", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCurrentBlock)
         End Sub
@@ -1233,14 +1229,6 @@ Partial Public Class CZaiMotochoResultData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property ShohizeiritsuNaibuIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnShohizeiritsuNaibuID
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property CurrentBlockColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnCurrentBlock
@@ -1284,9 +1272,9 @@ Partial Public Class CZaiMotochoResultData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddC_ZaiMotochoResultRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal SerialNumber As Integer, ByVal KessanKbn As String, ByVal NaibuTorihikiKbn As Boolean, ByVal InputSortNumber As Integer, ByVal DenpyoNumber As Integer, ByVal DenpyoDate As Date, ByVal Tekiyo As String, ByVal KakuninMarkNaibuID As Integer, ByVal InputStyleKbn As String, ByVal ModeKbn As String, ByVal TokureiName As String, ByVal IsZeinukiSeparation As Boolean, ByVal JiKamokuNaibuID As Integer, ByVal JiKamokuCode As Integer, ByVal JiHyojiName As String, ByVal JiHojoNaibuID As Integer, ByVal JiHojoCode As String, ByVal JiHojoHyojiName As String, ByVal JiBumonNaibuID As Integer, ByVal JiBumonCode As String, ByVal JiBumonName As String, ByVal JiInputKbn As String, ByVal JiInputKbnName As String, ByVal JiZeiritsuKbn As String, ByVal JiZeiritsu As Decimal, ByVal JiZeiritsuKbnName As String, ByVal JiKazeiKbn As Integer, ByVal JiKazeiKbnName As String, ByVal JiSeikyuKbn As String, ByVal JiSeikyuKbnCode As Integer, ByVal JiSeikyuKbnName As String, ByVal JiKariKashiFlg As String, ByVal JiHojoShiyoKbn As Boolean, ByVal JiJodanInputKazeiKbnName As String, ByVal JiGedanZeiritsuKbnName As String, ByVal AiteKamokuNaibuID As Integer, ByVal AiteKamokuCode As Integer, ByVal AiteHyojiName As String, ByVal AiteHojoNaibuID As Integer, ByVal AiteHojoCode As String, ByVal AiteHojoHyojiName As String, ByVal AiteBumonNaibuID As Integer, ByVal AiteBumonCode As String, ByVal AiteBumonName As String, ByVal AiteHojoShiyoKbn As Boolean, ByVal MotoKariKingaku As Decimal, ByVal MotoKashiKingaku As Decimal, ByVal MotoKariShohizeiKingaku As Decimal, ByVal MotoKashiShohizeiKingaku As Decimal, ByVal KessanTsukiKbn As String, ByVal FusenColorKbn As String, ByVal FusenColorKbnName As String, ByVal FusenTitle As String, ByVal Zandaka As Decimal, ByVal Syubetsu As Integer, ByVal Tsukisuu As Integer, ByVal MotoYY As Integer, ByVal MotoMMDD As String, ByVal ColorFlg As Boolean, ByVal AnMatchKbn As String, ByVal Page As Integer, ByVal MotochoSortKey As Integer, ByVal TekiyoMotochoNo As Integer, ByVal JiKamokuCodeChar As String, ByVal AiteKamokuCodeChar As String, ByVal IsMenzei As Boolean, ByVal JiInvoceAddName As String, ByVal JiKazeiKbnName2 As String, ByVal AiteInputKbn As String, ByVal AiteInputKbnName As String, ByVal AiteZeiritsuKbn As String, ByVal AiteZeiritsuKbnName As String, ByVal AiteKazeiKbn As Integer, ByVal AiteKazeiKbnName2 As String, ByVal AiteSeikyuKbn As String, ByVal AiteSeikyuKbnCode As Integer, ByVal AiteSeikyuKbnName As String, ByVal JiBumonShiyoKbn As Boolean, ByVal JiProjectShiyoKbn As Boolean, ByVal AiteBumonShiyoKbn As Boolean, ByVal AiteProjectShiyoKbn As Boolean, ByVal KakuninMarkName As String, ByVal IsOutsideData As Boolean, ByVal IsFilterEdit As Boolean, ByVal OutsideKingaku As Decimal, ByVal MotochoHyoujiFlg As Boolean, ByVal Zeiritsu As Decimal, ByVal ShiwakeInputUmu As Integer, ByVal BumonProjectNaibuID As Integer, ByVal ShohizeiritsuNaibuID As Integer, ByVal CurrentBlock As Integer) As C_ZaiMotochoResultRow
+        Public Overloads Function AddC_ZaiMotochoResultRow(ByVal JimushoID As String, ByVal NaibuID As Integer, ByVal SerialNumber As Integer, ByVal KessanKbn As String, ByVal NaibuTorihikiKbn As Boolean, ByVal InputSortNumber As Integer, ByVal DenpyoNumber As Integer, ByVal DenpyoDate As Date, ByVal Tekiyo As String, ByVal KakuninMarkNaibuID As Integer, ByVal InputStyleKbn As String, ByVal ModeKbn As String, ByVal TokureiName As String, ByVal IsZeinukiSeparation As Boolean, ByVal JiKamokuNaibuID As Integer, ByVal JiKamokuCode As Integer, ByVal JiHyojiName As String, ByVal JiHojoNaibuID As Integer, ByVal JiHojoCode As String, ByVal JiHojoHyojiName As String, ByVal JiBumonNaibuID As Integer, ByVal JiBumonCode As String, ByVal JiBumonName As String, ByVal JiInputKbn As String, ByVal JiInputKbnName As String, ByVal JiZeiritsuKbn As String, ByVal JiZeiritsu As Decimal, ByVal JiZeiritsuKbnName As String, ByVal JiKazeiKbn As Integer, ByVal JiKazeiKbnName As String, ByVal JiSeikyuKbn As String, ByVal JiSeikyuKbnCode As Integer, ByVal JiSeikyuKbnName As String, ByVal JiKariKashiFlg As String, ByVal JiHojoShiyoKbn As Boolean, ByVal JiJodanInputKazeiKbnName As String, ByVal JiGedanZeiritsuKbnName As String, ByVal AiteKamokuNaibuID As Integer, ByVal AiteKamokuCode As Integer, ByVal AiteHyojiName As String, ByVal AiteHojoNaibuID As Integer, ByVal AiteHojoCode As String, ByVal AiteHojoHyojiName As String, ByVal AiteBumonNaibuID As Integer, ByVal AiteBumonCode As String, ByVal AiteBumonName As String, ByVal AiteHojoShiyoKbn As Boolean, ByVal MotoKariKingaku As Decimal, ByVal MotoKashiKingaku As Decimal, ByVal MotoKariShohizeiKingaku As Decimal, ByVal MotoKashiShohizeiKingaku As Decimal, ByVal KessanTsukiKbn As String, ByVal FusenColorKbn As String, ByVal FusenColorKbnName As String, ByVal FusenTitle As String, ByVal Zandaka As Decimal, ByVal Syubetsu As Integer, ByVal Tsukisuu As Integer, ByVal MotoYY As Integer, ByVal MotoMMDD As String, ByVal ColorFlg As Boolean, ByVal AnMatchKbn As String, ByVal Page As Integer, ByVal MotochoSortKey As Integer, ByVal TekiyoMotochoNo As Integer, ByVal JiKamokuCodeChar As String, ByVal AiteKamokuCodeChar As String, ByVal IsMenzei As Boolean, ByVal JiInvoceAddName As String, ByVal JiKazeiKbnName2 As String, ByVal AiteInputKbn As String, ByVal AiteInputKbnName As String, ByVal AiteZeiritsuKbn As String, ByVal AiteZeiritsuKbnName As String, ByVal AiteKazeiKbn As Integer, ByVal AiteKazeiKbnName2 As String, ByVal AiteSeikyuKbn As String, ByVal AiteSeikyuKbnCode As Integer, ByVal AiteSeikyuKbnName As String, ByVal JiBumonShiyoKbn As Boolean, ByVal JiProjectShiyoKbn As Boolean, ByVal AiteBumonShiyoKbn As Boolean, ByVal AiteProjectShiyoKbn As Boolean, ByVal KakuninMarkName As String, ByVal IsOutsideData As Boolean, ByVal IsFilterEdit As Boolean, ByVal OutsideKingaku As Decimal, ByVal MotochoHyoujiFlg As Boolean, ByVal Zeiritsu As Decimal, ByVal ShiwakeInputUmu As Integer, ByVal BumonProjectNaibuID As Integer, ByVal CurrentBlock As Integer) As C_ZaiMotochoResultRow
             Dim rowC_ZaiMotochoResultRow As C_ZaiMotochoResultRow = CType(Me.NewRow,C_ZaiMotochoResultRow)
-            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, SerialNumber, KessanKbn, NaibuTorihikiKbn, InputSortNumber, DenpyoNumber, DenpyoDate, Tekiyo, KakuninMarkNaibuID, InputStyleKbn, ModeKbn, TokureiName, IsZeinukiSeparation, JiKamokuNaibuID, JiKamokuCode, JiHyojiName, JiHojoNaibuID, JiHojoCode, JiHojoHyojiName, JiBumonNaibuID, JiBumonCode, JiBumonName, JiInputKbn, JiInputKbnName, JiZeiritsuKbn, JiZeiritsu, JiZeiritsuKbnName, JiKazeiKbn, JiKazeiKbnName, JiSeikyuKbn, JiSeikyuKbnCode, JiSeikyuKbnName, JiKariKashiFlg, JiHojoShiyoKbn, JiJodanInputKazeiKbnName, JiGedanZeiritsuKbnName, AiteKamokuNaibuID, AiteKamokuCode, AiteHyojiName, AiteHojoNaibuID, AiteHojoCode, AiteHojoHyojiName, AiteBumonNaibuID, AiteBumonCode, AiteBumonName, AiteHojoShiyoKbn, MotoKariKingaku, MotoKashiKingaku, MotoKariShohizeiKingaku, MotoKashiShohizeiKingaku, KessanTsukiKbn, FusenColorKbn, FusenColorKbnName, FusenTitle, Zandaka, Syubetsu, Tsukisuu, MotoYY, MotoMMDD, ColorFlg, AnMatchKbn, Page, MotochoSortKey, TekiyoMotochoNo, JiKamokuCodeChar, AiteKamokuCodeChar, IsMenzei, JiInvoceAddName, JiKazeiKbnName2, AiteInputKbn, AiteInputKbnName, AiteZeiritsuKbn, AiteZeiritsuKbnName, AiteKazeiKbn, AiteKazeiKbnName2, AiteSeikyuKbn, AiteSeikyuKbnCode, AiteSeikyuKbnName, JiBumonShiyoKbn, JiProjectShiyoKbn, AiteBumonShiyoKbn, AiteProjectShiyoKbn, KakuninMarkName, IsOutsideData, IsFilterEdit, OutsideKingaku, MotochoHyoujiFlg, Zeiritsu, ShiwakeInputUmu, BumonProjectNaibuID, ShohizeiritsuNaibuID, CurrentBlock}
+            Dim columnValuesArray() As Object = New Object() {JimushoID, NaibuID, SerialNumber, KessanKbn, NaibuTorihikiKbn, InputSortNumber, DenpyoNumber, DenpyoDate, Tekiyo, KakuninMarkNaibuID, InputStyleKbn, ModeKbn, TokureiName, IsZeinukiSeparation, JiKamokuNaibuID, JiKamokuCode, JiHyojiName, JiHojoNaibuID, JiHojoCode, JiHojoHyojiName, JiBumonNaibuID, JiBumonCode, JiBumonName, JiInputKbn, JiInputKbnName, JiZeiritsuKbn, JiZeiritsu, JiZeiritsuKbnName, JiKazeiKbn, JiKazeiKbnName, JiSeikyuKbn, JiSeikyuKbnCode, JiSeikyuKbnName, JiKariKashiFlg, JiHojoShiyoKbn, JiJodanInputKazeiKbnName, JiGedanZeiritsuKbnName, AiteKamokuNaibuID, AiteKamokuCode, AiteHyojiName, AiteHojoNaibuID, AiteHojoCode, AiteHojoHyojiName, AiteBumonNaibuID, AiteBumonCode, AiteBumonName, AiteHojoShiyoKbn, MotoKariKingaku, MotoKashiKingaku, MotoKariShohizeiKingaku, MotoKashiShohizeiKingaku, KessanTsukiKbn, FusenColorKbn, FusenColorKbnName, FusenTitle, Zandaka, Syubetsu, Tsukisuu, MotoYY, MotoMMDD, ColorFlg, AnMatchKbn, Page, MotochoSortKey, TekiyoMotochoNo, JiKamokuCodeChar, AiteKamokuCodeChar, IsMenzei, JiInvoceAddName, JiKazeiKbnName2, AiteInputKbn, AiteInputKbnName, AiteZeiritsuKbn, AiteZeiritsuKbnName, AiteKazeiKbn, AiteKazeiKbnName2, AiteSeikyuKbn, AiteSeikyuKbnCode, AiteSeikyuKbnName, JiBumonShiyoKbn, JiProjectShiyoKbn, AiteBumonShiyoKbn, AiteProjectShiyoKbn, KakuninMarkName, IsOutsideData, IsFilterEdit, OutsideKingaku, MotochoHyoujiFlg, Zeiritsu, ShiwakeInputUmu, BumonProjectNaibuID, CurrentBlock}
             rowC_ZaiMotochoResultRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowC_ZaiMotochoResultRow)
             Return rowC_ZaiMotochoResultRow
@@ -1406,28 +1394,14 @@ Partial Public Class CZaiMotochoResultData
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NShohizeiritsuNaibuID() As Object
+        ''' <summary>
+        ''' The line's rate as the ledger screen matches it with the rates it colours (083 frmZaiSwMotochoInput.6.vb): the
+        ''' line's JiZeiritsuKbn, as the rates' ShohizeiritsuNaibuID is their ZeiritsuKbn (ZaiZeiritsuData.Added.Designer.vb).
+        ''' </summary>
+        Public ReadOnly Property ShohizeiritsuNaibuID() As Integer
             Get
-                Return Me(Me.tableC_ZaiMotochoResult.ShohizeiritsuNaibuIDColumn.ColumnName)
+                Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiMotochoResult.JiZeiritsuKbnColumn.ColumnName))
             End Get
-            Set
-                Me(Me.tableC_ZaiMotochoResult.ShohizeiritsuNaibuIDColumn.ColumnName) = value
-            End Set
-        End Property
-        
-        Public Property ShohizeiritsuNaibuID() As Integer
-            Get
-                Try 
-                    Return Jalnorex.Ixvorio.Framework.Library.NullReplace.NInt(Me(Me.tableC_ZaiMotochoResult.ShohizeiritsuNaibuIDColumn.ColumnName))
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiMotochoResult' にある列 'ShohizeiritsuNaibuID' の値は DBNull です。", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableC_ZaiMotochoResult.ShohizeiritsuNaibuIDColumn.ColumnName) = value
-            End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -2496,18 +2470,6 @@ Partial Public Class CZaiMotochoResultData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetBumonProjectNaibuIDNull()
             Me(Me.tableC_ZaiMotochoResult.BumonProjectNaibuIDColumn.ColumnName) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsShohizeiritsuNaibuIDNull() As Boolean
-            Return Me.IsNull(Me.tableC_ZaiMotochoResult.ShohizeiritsuNaibuIDColumn.ColumnName)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetShohizeiritsuNaibuIDNull()
-            Me(Me.tableC_ZaiMotochoResult.ShohizeiritsuNaibuIDColumn.ColumnName) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

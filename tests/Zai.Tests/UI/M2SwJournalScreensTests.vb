@@ -248,6 +248,42 @@ Public Class M2SwJournalScreensTests
         Assert.True(gone, "F12 did not reach the journal screen after the ledger closed")
     End Sub
 
+    ''' <summary>
+    ''' 表示 > 元帳 of 511 in May, 軽減 colouring on (its default): of two sales, only the one at the rate the ledger colours
+    ''' as 軽減 (税率区分 3, frmZaiSwMotochoInput.3.vb) is painted in the 軽減 colour, the 10% one (区分 5) is not.
+    ''' </summary>
+    <Fact>
+    Public Sub TheLedgerColoursOnlyTheLinesAtTheReducedRate()
+        Dim colours As Color() = Nothing, keigen As Color
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            For Each v In {({99506, 1111, "5"}), ({99507, 2222, "3"})}
+                Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku, KashiZeiritsuKbn) VALUES ('0001', 1, @p0, 0, '0', 9, @p1, 1, @p2, 5, @p2, @p2, @p3)", v(0), New Date(2026, 5, 22), v(1), v(2))
+            Next
+            ClientSettings.Run(JournalStyle, Sub() job.Run("mnuSwShiwakeInput", Sub(journal)
+                Dim shiji As Form = PressMenu(journal, "mnuSwMotochoInputItem")
+                TypeInto(Field(Of Control)(shiji, "uclFromMonth"), "5")
+                TypeInto(Field(Of Control)(shiji, "uclToMonth"), "5")
+                Dim account As Object = Field(Of Control)(shiji, "uclKamokuHojoCode")
+                TypeInto(Field(Of Control)(account, "txtKamokuCode"), "511")
+                Field(Of Control)(account, "txtHojoKamokuCode").Focus()
+                Dim ledger As Form = Confirm(shiji)
+                keigen = Field(Of Object)(ledger, "ShiwakeInputBaseDataHolder").ColorSearchShijiData.KeigenBackColor
+                Dim sheet = Field(Of MultiRowSheet)(ledger, "dgdMotochoList")
+                colours = {"1,111", "2,222"}.Select(Function(t) Enumerable.Range(0, sheet.MaxMRows).
+                    Where(Function(m) sheet(m, 11, 0).Text = t).Select(Function(m) sheet(m, 0, 0).BackColor).Single()).ToArray()
+                ledger.Close()
+                shiji.Close()
+                Application.DoEvents()
+            End Sub))
+        Finally
+            Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (99506, 99507)")
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+        Assert.Equal(keigen, colours(1))
+        Assert.NotEqual(keigen, colours(0))
+    End Sub
+
     ''' <summary>表示 > 日記帳: 1 to 31 May confirmed open the day book listing the month's voucher.</summary>
     <Fact>
     Public Sub TheDayBookListsTheVouchersOfTheChosenMonth()
