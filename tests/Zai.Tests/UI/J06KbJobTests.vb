@@ -497,10 +497,7 @@ Public Class J06KbJobTests
         Dim said As String() = Nothing
         Dim job As New BMenuJob(Function(f) False)
         job.Run("mnuKbLocalBenchmark", Sub(screen)
-                                           Dim list = CType(screen, Jalnorex.Ixvorio.Zai.Fw.Report.frmZaiFwPrintShijiBase).ReportListSheet
-                                           list.Focus()
-                                           list.ActivePosition = New GrapeCity.Win.ElTabelle.Position(8, 0)
-                                           J02SwJobTests.Keyboard(screen, "0")
+                                           ShTaxSheetJobTests.TypeCopies(screen, 0, "0")
                                            U2AcrossScreensTests.KeyToFocused(screen, Keys.F9)
                                            said = job.Messages.ToArray()
                                        End Sub)

@@ -183,13 +183,8 @@ Public Class M2SwJournalScreensTests
         Try
             Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku, Tekiyo) VALUES ('0001', 1, 99504, 0, '0', 6, @p0, 2, 4321, 1, 4321, 4321, N'元帳')", New Date(2026, 5, 21))
             ClientSettings.Run(JournalStyle, Sub() job.Run("mnuSwShiwakeInput", Sub(journal)
-                Dim shiji As Form = PressMenu(journal, "mnuSwMotochoInputItem")
-                TypeInto(Field(Of Control)(shiji, "uclFromMonth"), "5")
-                TypeInto(Field(Of Control)(shiji, "uclToMonth"), "5")
-                Dim account As Object = Field(Of Control)(shiji, "uclKamokuHojoCode")
-                TypeInto(Field(Of Control)(account, "txtKamokuCode"), "111")
-                Field(Of Control)(account, "txtHojoKamokuCode").Focus()
-                Dim ledger As Form = Confirm(shiji)
+                Dim shiji As Form = Nothing
+                Dim ledger As Form = OpenMayLedger(journal, "111", shiji)
                 before = LedgerRow(ledger)
                 PressMenu(ledger, "mnuSwStackerDuplicateMenuItem")
                 info = Field(Of Control)(ledger, "lblInfo").Text
@@ -230,13 +225,8 @@ Public Class M2SwJournalScreensTests
         Try
             Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, 99505, 0, '0', 7, @p0, 1, 4321, 5, 4321, 4321)", New Date(2026, 5, 21))
             ClientSettings.Run(JournalStyle, Sub() job.Run("mnuSwShiwakeInput", Sub(journal)
-                Dim shiji As Form = PressMenu(journal, "mnuSwMotochoInputItem")
-                TypeInto(Field(Of Control)(shiji, "uclFromMonth"), "5")
-                TypeInto(Field(Of Control)(shiji, "uclToMonth"), "5")
-                Dim account As Object = Field(Of Control)(shiji, "uclKamokuHojoCode")
-                TypeInto(Field(Of Control)(account, "txtKamokuCode"), "111")
-                Field(Of Control)(account, "txtHojoKamokuCode").Focus()
-                Dim ledger As Form = Confirm(shiji)
+                Dim shiji As Form = Nothing
+                Dim ledger As Form = OpenMayLedger(journal, "111", shiji)
                 U2AcrossScreensTests.KeyToFocused(ledger, Keys.F12)
                 U2AcrossScreensTests.KeyToFocused(journal, Keys.F12)
                 gone = ledger.IsDisposed AndAlso shiji.IsDisposed AndAlso journal.IsDisposed
@@ -261,13 +251,8 @@ Public Class M2SwJournalScreensTests
                 Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku, KashiZeiritsuKbn) VALUES ('0001', 1, @p0, 0, '0', 9, @p1, 1, @p2, 5, @p2, @p2, @p3)", v(0), New Date(2026, 5, 22), v(1), v(2))
             Next
             ClientSettings.Run(JournalStyle, Sub() job.Run("mnuSwShiwakeInput", Sub(journal)
-                Dim shiji As Form = PressMenu(journal, "mnuSwMotochoInputItem")
-                TypeInto(Field(Of Control)(shiji, "uclFromMonth"), "5")
-                TypeInto(Field(Of Control)(shiji, "uclToMonth"), "5")
-                Dim account As Object = Field(Of Control)(shiji, "uclKamokuHojoCode")
-                TypeInto(Field(Of Control)(account, "txtKamokuCode"), "511")
-                Field(Of Control)(account, "txtHojoKamokuCode").Focus()
-                Dim ledger As Form = Confirm(shiji)
+                Dim shiji As Form = Nothing
+                Dim ledger As Form = OpenMayLedger(journal, "511", shiji)
                 keigen = Field(Of Object)(ledger, "ShiwakeInputBaseDataHolder").ColorSearchShijiData.KeigenBackColor
                 Dim sheet = Field(Of MultiRowSheet)(ledger, "dgdMotochoList")
                 colours = {"1,111", "2,222"}.Select(Function(t) Enumerable.Range(0, sheet.MaxMRows).
@@ -555,6 +540,17 @@ Public Class M2SwJournalScreensTests
             If sheet(m, 0, 0).Text <> "" Then Return {0, 2, 3, 4, 10, 11}.Select(Function(c) sheet(m, c, 0).Text).ToArray()
         Next
         Return Nothing
+    End Function
+
+    ''' <summary>表示 > 元帳 for May and the account typed, confirmed: the ledger, and in shiji its settings screen.</summary>
+    Private Shared Function OpenMayLedger(journal As Form, account As String, ByRef shiji As Form) As Form
+        shiji = PressMenu(journal, "mnuSwMotochoInputItem")
+        TypeInto(Field(Of Control)(shiji, "uclFromMonth"), "5")
+        TypeInto(Field(Of Control)(shiji, "uclToMonth"), "5")
+        Dim code As Object = Field(Of Control)(shiji, "uclKamokuHojoCode")
+        TypeInto(Field(Of Control)(code, "txtKamokuCode"), account)
+        Field(Of Control)(code, "txtHojoKamokuCode").Focus()
+        Return Confirm(shiji)
     End Function
 
     ''' <summary>Presses the screen's 確認 and returns the screen it opened.</summary>
