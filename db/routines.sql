@@ -1919,21 +1919,113 @@ GO
 
 -- UF_ZaiFw2GetBumonHaifuCalc: the common-cost allocation of the year KiKbn, in the columns of C_ZaiBumonKyotsuhiHaifu (plus
 -- KamokuKbn '0'): one row per common-cost department (M_CmmZaiKomonsakiBumonInfo.KyotsuhiBumon 1), receiving department and
--- account of its allocation rates (M_ZaiBumonHaifuritsu: BumonNaibuID the common-cost department, HaihusakiBumonNaibuID the
--- receiving one, Haifuritsu a fraction, 1 for 100 %: 087 ZaiBmHaifugakuOutputCreateLogic prints it x 100), and one per
--- common-cost department itself and account (its own figures, the first column and the rates' base of 087's statement;
--- nothing allocated to it). For each month 1-13: the receiving department's own debit and credit totals of the
+-- account it allocates: by its allocation rates (M_ZaiBumonHaifuritsu: BumonNaibuID the common-cost department,
+-- HaihusakiBumonNaibuID the receiving one, Haifuritsu a fraction, 1 for 100 %: 087 ZaiBmHaifugakuOutputCreateLogic prints it
+-- x 100), or, for an account whose basis (M_ZaiHaifuKijun.HaifuKijunCode, as 05-35 stores it) is 2-8, to each of its receiving
+-- departments (M_ZaiBumonHaifuShukei kind 1, as 05-32 stores them); and one per common-cost department itself and account (its
+-- own figures, the first column and the rates' base of 087's statement; nothing allocated to it). For each month 1-13: the
+-- receiving department's own debit and credit totals of the
 -- account (UF_ZaiFwGetShiwakeTsukiMeisai, and the amounts typed on 05-37, UF_ZaiFw2GetBumonNyuryokuMeisai), its change
 -- (HasseiGaku: debit - credit for a debit account, credit - debit for a credit account) and balance from month 1 (Zandaka,
--- from 0), the allocated part of the common-cost department's change
--- of the account (HaifuHasseiGaku, the change x Haifuritsu, rounded) and the allocations summed from month 1
--- (HaifuRuikeiGaku). The ...KessanNashi columns leave out the settlement vouchers; the others hold them when
--- @KessanShiwake is 'True' or '1'. Allocation bases other than the set rates (M_ZaiHaifuKijun codes 2-8) have no rate
--- rows here, so they allocate nothing.
+-- from 0), the allocated part of the common-cost department's change of the account (HaifuHasseiGaku) and the allocations
+-- summed from month 1 (HaifuRuikeiGaku). The part is the change x the rate, or x the receiving department's share of the
+-- basis among the receiving departments (none when they all have 0): 2 人数比率 its head counts on 05-34 (SetteiKbn 1 and 2,
+-- 営業 and 製造, as 087's profit and loss counts them), 3 面積比率 its area (SetteiKbn 3), 4 指定科目比率 its change of the
+-- accounts chosen on 05-35 (M_ZaiHaifuritsuSanshutsuKamoku), each by its side, 5 売上高, 6 売上原価, 7 製造原価, 8 販管費比率 its
+-- change of the accounts under the total accounts that 087's outputs take for them (M_ZaiYosoShikibetsu JunUriage,
+-- UriageGenka, TokiSeizoGenka, Hankanhi, as 007 ZaiGokeiKamokuDac.SelectInfoByYosoShikibetsuID), by the total's side; each
+-- rounded. A common-cost department whose allocation is 累計 (HaifuGakuKbn '1', 05-35) takes the change and the basis summed
+-- from month 1, and a month allocates the rounded part less the part of the month before. The ...KessanNashi columns leave
+-- out the settlement vouchers; the others hold them when @KessanShiwake is 'True' or '1'.
 CREATE FUNCTION UF_ZaiFw2GetBumonHaifuCalc (@JimushoID nvarchar(20), @NaibuID int, @KiKbn int, @KessanShiwake nvarchar(10))
 RETURNS TABLE
 AS
 RETURN (
+    WITH GokeiTree (GokeiNaibuID, ChildNaibuID) AS (
+        SELECT G.GokeiNaibuID, G.GokeiNaibuID
+          FROM M_ZaiGokeiKamoku AS G
+         WHERE G.JimushoID = @JimushoID AND G.NaibuID = @NaibuID
+        UNION ALL
+        SELECT T.GokeiNaibuID, C.GokeiNaibuID
+          FROM GokeiTree AS T
+          JOIN M_ZaiGokeiKamoku AS C ON C.JimushoID = @JimushoID AND C.NaibuID = @NaibuID AND C.ShukeisakiNaibuID = T.ChildNaibuID
+                                    AND C.GokeiNaibuID <> C.ShukeisakiNaibuID
+    ),
+    L AS (
+        SELECT * FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, @KiKbn)
+        UNION ALL SELECT * FROM UF_ZaiFw2GetBumonNyuryokuMeisai(@JimushoID, @NaibuID, @KiKbn)
+    ),
+    Haifusaki (KyotsuhiBumonNaibuID, BumonNaibuID, KamokuNaibuID, HaifuKijunCode, Ritsu, HaifuGakuKbn, Sign) AS (
+        SELECT R.BumonNaibuID, R.HaihusakiBumonNaibuID, R.KamokuNaibuID, '1', ISNULL(R.Haifuritsu, 0), KB.HaifuGakuKbn,
+               CASE WHEN K0.KariKashiKbn = '1' THEN -1 ELSE 1 END
+          FROM M_ZaiBumonHaifuritsu AS R
+          JOIN M_CmmZaiKomonsakiBumonInfo AS KB ON KB.JimushoID = R.JimushoID AND KB.NaibuID = R.NaibuID
+                                               AND KB.BumonNaibuID = R.BumonNaibuID AND KB.KyotsuhiBumon = 1
+          JOIN M_ZaiKanjoKamoku AS K0 ON K0.JimushoID = R.JimushoID AND K0.NaibuID = R.NaibuID AND K0.KamokuNaibuID = R.KamokuNaibuID
+         WHERE R.JimushoID = @JimushoID AND R.NaibuID = @NaibuID
+        UNION
+        SELECT H.BumonNaibuID, S.HaihusakiBumonNaibuID, H.KamokuNaibuID, H.HaifuKijunCode, 0, KB.HaifuGakuKbn,
+               CASE WHEN K0.KariKashiKbn = '1' THEN -1 ELSE 1 END
+          FROM M_ZaiHaifuKijun AS H
+          JOIN M_CmmZaiKomonsakiBumonInfo AS KB ON KB.JimushoID = H.JimushoID AND KB.NaibuID = H.NaibuID
+                                               AND KB.BumonNaibuID = H.BumonNaibuID AND KB.KyotsuhiBumon = 1
+          JOIN M_ZaiBumonHaifuShukei AS S ON S.JimushoID = H.JimushoID AND S.NaibuID = H.NaibuID AND S.BumonNaibuID = H.BumonNaibuID
+                                         AND S.KyotsuhiBumon = '1'
+          JOIN M_ZaiKanjoKamoku AS K0 ON K0.JimushoID = H.JimushoID AND K0.NaibuID = H.NaibuID AND K0.KamokuNaibuID = H.KamokuNaibuID
+         WHERE H.JimushoID = @JimushoID AND H.NaibuID = @NaibuID AND H.HaifuKijunCode IN ('2', '3', '4', '5', '6', '7', '8')
+    ),
+    P AS (
+        SELECT * FROM Haifusaki
+        UNION
+        SELECT KyotsuhiBumonNaibuID, KyotsuhiBumonNaibuID, KamokuNaibuID, '0', 0, HaifuGakuKbn, Sign FROM Haifusaki
+    ),
+    KijunKamoku (KyotsuhiBumonNaibuID, KamokuNaibuID, HaifuKijunCode, KijunKamokuNaibuID, Sign) AS (
+        SELECT A.BumonNaibuID, A.KamokuNaibuID, '4', A.SanshutsuKamokuNaibuID, CASE WHEN K.KariKashiKbn = '1' THEN -1 ELSE 1 END
+          FROM M_ZaiHaifuritsuSanshutsuKamoku AS A
+          JOIN M_ZaiKanjoKamoku AS K ON K.JimushoID = A.JimushoID AND K.NaibuID = A.NaibuID AND K.KamokuNaibuID = A.SanshutsuKamokuNaibuID
+         WHERE A.JimushoID = @JimushoID AND A.NaibuID = @NaibuID
+        UNION
+        SELECT H.BumonNaibuID, H.KamokuNaibuID, H.HaifuKijunCode, K.KamokuNaibuID, CASE WHEN G.KariKashiKbn = '1' THEN -1 ELSE 1 END
+          FROM M_ZaiHaifuKijun AS H
+          JOIN M_ZaiYosoShikibetsu AS Y ON Y.JimushoID = H.JimushoID AND Y.KamokuKbn = '1'
+                                       AND Y.YosoShikibetsuID = CASE H.HaifuKijunCode WHEN '5' THEN 'JunUriage' WHEN '6' THEN 'UriageGenka'
+                                                                                       WHEN '7' THEN 'TokiSeizoGenka' WHEN '8' THEN 'Hankanhi' END
+          JOIN M_ZaiGokeiKamoku AS G ON G.JimushoID = H.JimushoID AND G.NaibuID = H.NaibuID AND G.YosoKbn LIKE Y.YosoKbn + '%'
+          JOIN GokeiTree AS T ON T.GokeiNaibuID = G.GokeiNaibuID
+          JOIN M_ZaiKanjoKamoku AS K ON K.JimushoID = H.JimushoID AND K.NaibuID = H.NaibuID AND K.ShukeisakiNaibuID = T.ChildNaibuID
+         WHERE H.JimushoID = @JimushoID AND H.NaibuID = @NaibuID
+    ),
+    Getsu (KyotsuhiBumonNaibuID, BumonNaibuID, KamokuNaibuID, HaifuKijunCode, Ritsu, HaifuGakuKbn, KessanNashi, Tsukisu, Gaku, KijunGaku) AS (
+        SELECT P.KyotsuhiBumonNaibuID, P.BumonNaibuID, P.KamokuNaibuID, P.HaifuKijunCode, P.Ritsu, P.HaifuGakuKbn, N.KessanNashi, M.Tsukisu,
+               P.Sign * ISNULL((SELECT SUM(L.Kari - L.Kashi) FROM L
+                                 WHERE L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.KamokuNaibuID = P.KamokuNaibuID AND L.Tsukisu = M.Tsukisu
+                                   AND (L.KessanNashi = 1 OR (N.KessanNashi = 0 AND @KessanShiwake IN ('True', '1')))), 0),
+               CASE WHEN P.HaifuKijunCode IN ('2', '3')
+                    THEN ISNULL((SELECT SUM(CASE M.Tsukisu WHEN 1 THEN Z.Tsuki1 WHEN 2 THEN Z.Tsuki2 WHEN 3 THEN Z.Tsuki3 WHEN 4 THEN Z.Tsuki4 WHEN 5 THEN Z.Tsuki5 WHEN 6 THEN Z.Tsuki6 WHEN 7 THEN Z.Tsuki7 WHEN 8 THEN Z.Tsuki8 WHEN 9 THEN Z.Tsuki9 WHEN 10 THEN Z.Tsuki10 WHEN 11 THEN Z.Tsuki11 WHEN 12 THEN Z.Tsuki12 ELSE Z.Tsuki13 END)
+                                   FROM M_ZaiBumonNinzuMenseki AS Z
+                                  WHERE Z.JimushoID = @JimushoID AND Z.NaibuID = @NaibuID AND Z.BumonNaibuID = P.BumonNaibuID
+                                    AND Z.SetteiKbn IN (CASE WHEN P.HaifuKijunCode = '2' THEN '1' ELSE '3' END, CASE WHEN P.HaifuKijunCode = '2' THEN '2' ELSE '3' END)), 0)
+                    ELSE ISNULL((SELECT SUM(A.Sign * (L.Kari - L.Kashi)) FROM KijunKamoku AS A
+                                   JOIN L ON L.KamokuNaibuID = A.KijunKamokuNaibuID
+                                  WHERE A.KyotsuhiBumonNaibuID = P.KyotsuhiBumonNaibuID AND A.KamokuNaibuID = P.KamokuNaibuID
+                                    AND A.HaifuKijunCode = P.HaifuKijunCode AND L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = M.Tsukisu
+                                    AND (L.KessanNashi = 1 OR (N.KessanNashi = 0 AND @KessanShiwake IN ('True', '1')))), 0) END
+          FROM P
+         CROSS JOIN (SELECT 1 AS Tsukisu UNION ALL SELECT 2 UNION ALL SELECT 3 UNION ALL SELECT 4 UNION ALL SELECT 5 UNION ALL SELECT 6 UNION ALL SELECT 7 UNION ALL SELECT 8 UNION ALL SELECT 9 UNION ALL SELECT 10 UNION ALL SELECT 11 UNION ALL SELECT 12 UNION ALL SELECT 13) AS M
+         CROSS JOIN (SELECT 1 AS KessanNashi UNION ALL SELECT 0) AS N
+    ),
+    Kikan (KyotsuhiBumonNaibuID, BumonNaibuID, KamokuNaibuID, HaifuKijunCode, Ritsu, HaifuGakuKbn, KessanNashi, Tsukisu, Gaku, KijunGaku) AS (
+        SELECT G.KyotsuhiBumonNaibuID, G.BumonNaibuID, G.KamokuNaibuID, G.HaifuKijunCode, G.Ritsu, G.HaifuGakuKbn, G.KessanNashi, G.Tsukisu,
+               CASE WHEN G.HaifuGakuKbn = '1' THEN SUM(G.Gaku) OVER (PARTITION BY G.KyotsuhiBumonNaibuID, G.BumonNaibuID, G.KamokuNaibuID, G.KessanNashi ORDER BY G.Tsukisu) ELSE G.Gaku END,
+               CASE WHEN G.HaifuGakuKbn = '1' THEN SUM(G.KijunGaku) OVER (PARTITION BY G.KyotsuhiBumonNaibuID, G.BumonNaibuID, G.KamokuNaibuID, G.KessanNashi ORDER BY G.Tsukisu) ELSE G.KijunGaku END
+          FROM Getsu AS G
+    ),
+    Haifu (KyotsuhiBumonNaibuID, BumonNaibuID, KamokuNaibuID, HaifuGakuKbn, KessanNashi, Tsukisu, Gaku) AS (
+        SELECT K.KyotsuhiBumonNaibuID, K.BumonNaibuID, K.KamokuNaibuID, K.HaifuGakuKbn, K.KessanNashi, K.Tsukisu,
+               ROUND(CASE WHEN K.HaifuKijunCode = '1' THEN K.Gaku * K.Ritsu
+                          ELSE ISNULL(K.Gaku * K.KijunGaku * 1.0 / NULLIF(SUM(K.KijunGaku) OVER (PARTITION BY K.KyotsuhiBumonNaibuID, K.KamokuNaibuID, K.KessanNashi, K.Tsukisu), 0), 0) END, 0)
+          FROM Kikan AS K
+    )
     SELECT S.KyotsuhiBumonNaibuID, S.BumonNaibuID, S.KamokuNaibuID, B.BumonCode, K.KamokuCode, K.KamokuCodeChar,
            K.HyojiName AS KamokuHyojiName, K.KariKashiKbn, K.TotalHyoKbn AS HyoKbn, K.TotalLevelKbn AS LevelKbn,
            K.TotalSeifuKbn AS SeifuKbn, K.ShukeisakiNaibuID, CAST('0' AS nvarchar(2)) AS KamokuKbn,
@@ -1941,281 +2033,233 @@ RETURN (
            S.KashiN1 AS KashikataHasseiGaku1KessanNashi,
            S.Sign * (S.KariN1 - S.KashiN1) AS HasseiGaku1KessanNashi,
            S.Sign * (S.KariN1 - S.KashiN1) AS Zandaka1KessanNashi,
-           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu, 0) AS HaifuHasseiGaku1KessanNashi,
-           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu, 0) AS HaifuRuikeiGaku1KessanNashi,
+           H.HN1 AS HaifuHasseiGaku1KessanNashi,
+           H.HN1 AS HaifuRuikeiGaku1KessanNashi,
            S.KariN2 AS KarikataHasseiGaku2KessanNashi,
            S.KashiN2 AS KashikataHasseiGaku2KessanNashi,
            S.Sign * (S.KariN2 - S.KashiN2) AS HasseiGaku2KessanNashi,
            S.Sign * (S.KariN1 - S.KashiN1) + S.Sign * (S.KariN2 - S.KashiN2) AS Zandaka2KessanNashi,
-           ROUND(S.Sign * (S.CKariN2 - S.CKashiN2) * S.Ritsu, 0) AS HaifuHasseiGaku2KessanNashi,
-           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN2 - S.CKashiN2) * S.Ritsu, 0) AS HaifuRuikeiGaku2KessanNashi,
+           H.HN2 AS HaifuHasseiGaku2KessanNashi,
+           H.HN1 + H.HN2 AS HaifuRuikeiGaku2KessanNashi,
            S.KariN3 AS KarikataHasseiGaku3KessanNashi,
            S.KashiN3 AS KashikataHasseiGaku3KessanNashi,
            S.Sign * (S.KariN3 - S.KashiN3) AS HasseiGaku3KessanNashi,
            S.Sign * (S.KariN1 - S.KashiN1) + S.Sign * (S.KariN2 - S.KashiN2) + S.Sign * (S.KariN3 - S.KashiN3) AS Zandaka3KessanNashi,
-           ROUND(S.Sign * (S.CKariN3 - S.CKashiN3) * S.Ritsu, 0) AS HaifuHasseiGaku3KessanNashi,
-           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN2 - S.CKashiN2) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN3 - S.CKashiN3) * S.Ritsu, 0) AS HaifuRuikeiGaku3KessanNashi,
+           H.HN3 AS HaifuHasseiGaku3KessanNashi,
+           H.HN1 + H.HN2 + H.HN3 AS HaifuRuikeiGaku3KessanNashi,
            S.KariN4 AS KarikataHasseiGaku4KessanNashi,
            S.KashiN4 AS KashikataHasseiGaku4KessanNashi,
            S.Sign * (S.KariN4 - S.KashiN4) AS HasseiGaku4KessanNashi,
            S.Sign * (S.KariN1 - S.KashiN1) + S.Sign * (S.KariN2 - S.KashiN2) + S.Sign * (S.KariN3 - S.KashiN3) + S.Sign * (S.KariN4 - S.KashiN4) AS Zandaka4KessanNashi,
-           ROUND(S.Sign * (S.CKariN4 - S.CKashiN4) * S.Ritsu, 0) AS HaifuHasseiGaku4KessanNashi,
-           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN2 - S.CKashiN2) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN3 - S.CKashiN3) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN4 - S.CKashiN4) * S.Ritsu, 0) AS HaifuRuikeiGaku4KessanNashi,
+           H.HN4 AS HaifuHasseiGaku4KessanNashi,
+           H.HN1 + H.HN2 + H.HN3 + H.HN4 AS HaifuRuikeiGaku4KessanNashi,
            S.KariN5 AS KarikataHasseiGaku5KessanNashi,
            S.KashiN5 AS KashikataHasseiGaku5KessanNashi,
            S.Sign * (S.KariN5 - S.KashiN5) AS HasseiGaku5KessanNashi,
            S.Sign * (S.KariN1 - S.KashiN1) + S.Sign * (S.KariN2 - S.KashiN2) + S.Sign * (S.KariN3 - S.KashiN3) + S.Sign * (S.KariN4 - S.KashiN4) + S.Sign * (S.KariN5 - S.KashiN5) AS Zandaka5KessanNashi,
-           ROUND(S.Sign * (S.CKariN5 - S.CKashiN5) * S.Ritsu, 0) AS HaifuHasseiGaku5KessanNashi,
-           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN2 - S.CKashiN2) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN3 - S.CKashiN3) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN4 - S.CKashiN4) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN5 - S.CKashiN5) * S.Ritsu, 0) AS HaifuRuikeiGaku5KessanNashi,
+           H.HN5 AS HaifuHasseiGaku5KessanNashi,
+           H.HN1 + H.HN2 + H.HN3 + H.HN4 + H.HN5 AS HaifuRuikeiGaku5KessanNashi,
            S.KariN6 AS KarikataHasseiGaku6KessanNashi,
            S.KashiN6 AS KashikataHasseiGaku6KessanNashi,
            S.Sign * (S.KariN6 - S.KashiN6) AS HasseiGaku6KessanNashi,
            S.Sign * (S.KariN1 - S.KashiN1) + S.Sign * (S.KariN2 - S.KashiN2) + S.Sign * (S.KariN3 - S.KashiN3) + S.Sign * (S.KariN4 - S.KashiN4) + S.Sign * (S.KariN5 - S.KashiN5) + S.Sign * (S.KariN6 - S.KashiN6) AS Zandaka6KessanNashi,
-           ROUND(S.Sign * (S.CKariN6 - S.CKashiN6) * S.Ritsu, 0) AS HaifuHasseiGaku6KessanNashi,
-           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN2 - S.CKashiN2) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN3 - S.CKashiN3) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN4 - S.CKashiN4) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN5 - S.CKashiN5) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN6 - S.CKashiN6) * S.Ritsu, 0) AS HaifuRuikeiGaku6KessanNashi,
+           H.HN6 AS HaifuHasseiGaku6KessanNashi,
+           H.HN1 + H.HN2 + H.HN3 + H.HN4 + H.HN5 + H.HN6 AS HaifuRuikeiGaku6KessanNashi,
            S.KariN7 AS KarikataHasseiGaku7KessanNashi,
            S.KashiN7 AS KashikataHasseiGaku7KessanNashi,
            S.Sign * (S.KariN7 - S.KashiN7) AS HasseiGaku7KessanNashi,
            S.Sign * (S.KariN1 - S.KashiN1) + S.Sign * (S.KariN2 - S.KashiN2) + S.Sign * (S.KariN3 - S.KashiN3) + S.Sign * (S.KariN4 - S.KashiN4) + S.Sign * (S.KariN5 - S.KashiN5) + S.Sign * (S.KariN6 - S.KashiN6) + S.Sign * (S.KariN7 - S.KashiN7) AS Zandaka7KessanNashi,
-           ROUND(S.Sign * (S.CKariN7 - S.CKashiN7) * S.Ritsu, 0) AS HaifuHasseiGaku7KessanNashi,
-           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN2 - S.CKashiN2) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN3 - S.CKashiN3) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN4 - S.CKashiN4) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN5 - S.CKashiN5) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN6 - S.CKashiN6) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN7 - S.CKashiN7) * S.Ritsu, 0) AS HaifuRuikeiGaku7KessanNashi,
+           H.HN7 AS HaifuHasseiGaku7KessanNashi,
+           H.HN1 + H.HN2 + H.HN3 + H.HN4 + H.HN5 + H.HN6 + H.HN7 AS HaifuRuikeiGaku7KessanNashi,
            S.KariN8 AS KarikataHasseiGaku8KessanNashi,
            S.KashiN8 AS KashikataHasseiGaku8KessanNashi,
            S.Sign * (S.KariN8 - S.KashiN8) AS HasseiGaku8KessanNashi,
            S.Sign * (S.KariN1 - S.KashiN1) + S.Sign * (S.KariN2 - S.KashiN2) + S.Sign * (S.KariN3 - S.KashiN3) + S.Sign * (S.KariN4 - S.KashiN4) + S.Sign * (S.KariN5 - S.KashiN5) + S.Sign * (S.KariN6 - S.KashiN6) + S.Sign * (S.KariN7 - S.KashiN7) + S.Sign * (S.KariN8 - S.KashiN8) AS Zandaka8KessanNashi,
-           ROUND(S.Sign * (S.CKariN8 - S.CKashiN8) * S.Ritsu, 0) AS HaifuHasseiGaku8KessanNashi,
-           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN2 - S.CKashiN2) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN3 - S.CKashiN3) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN4 - S.CKashiN4) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN5 - S.CKashiN5) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN6 - S.CKashiN6) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN7 - S.CKashiN7) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN8 - S.CKashiN8) * S.Ritsu, 0) AS HaifuRuikeiGaku8KessanNashi,
+           H.HN8 AS HaifuHasseiGaku8KessanNashi,
+           H.HN1 + H.HN2 + H.HN3 + H.HN4 + H.HN5 + H.HN6 + H.HN7 + H.HN8 AS HaifuRuikeiGaku8KessanNashi,
            S.KariN9 AS KarikataHasseiGaku9KessanNashi,
            S.KashiN9 AS KashikataHasseiGaku9KessanNashi,
            S.Sign * (S.KariN9 - S.KashiN9) AS HasseiGaku9KessanNashi,
            S.Sign * (S.KariN1 - S.KashiN1) + S.Sign * (S.KariN2 - S.KashiN2) + S.Sign * (S.KariN3 - S.KashiN3) + S.Sign * (S.KariN4 - S.KashiN4) + S.Sign * (S.KariN5 - S.KashiN5) + S.Sign * (S.KariN6 - S.KashiN6) + S.Sign * (S.KariN7 - S.KashiN7) + S.Sign * (S.KariN8 - S.KashiN8) + S.Sign * (S.KariN9 - S.KashiN9) AS Zandaka9KessanNashi,
-           ROUND(S.Sign * (S.CKariN9 - S.CKashiN9) * S.Ritsu, 0) AS HaifuHasseiGaku9KessanNashi,
-           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN2 - S.CKashiN2) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN3 - S.CKashiN3) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN4 - S.CKashiN4) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN5 - S.CKashiN5) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN6 - S.CKashiN6) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN7 - S.CKashiN7) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN8 - S.CKashiN8) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN9 - S.CKashiN9) * S.Ritsu, 0) AS HaifuRuikeiGaku9KessanNashi,
+           H.HN9 AS HaifuHasseiGaku9KessanNashi,
+           H.HN1 + H.HN2 + H.HN3 + H.HN4 + H.HN5 + H.HN6 + H.HN7 + H.HN8 + H.HN9 AS HaifuRuikeiGaku9KessanNashi,
            S.KariN10 AS KarikataHasseiGaku10KessanNashi,
            S.KashiN10 AS KashikataHasseiGaku10KessanNashi,
            S.Sign * (S.KariN10 - S.KashiN10) AS HasseiGaku10KessanNashi,
            S.Sign * (S.KariN1 - S.KashiN1) + S.Sign * (S.KariN2 - S.KashiN2) + S.Sign * (S.KariN3 - S.KashiN3) + S.Sign * (S.KariN4 - S.KashiN4) + S.Sign * (S.KariN5 - S.KashiN5) + S.Sign * (S.KariN6 - S.KashiN6) + S.Sign * (S.KariN7 - S.KashiN7) + S.Sign * (S.KariN8 - S.KashiN8) + S.Sign * (S.KariN9 - S.KashiN9) + S.Sign * (S.KariN10 - S.KashiN10) AS Zandaka10KessanNashi,
-           ROUND(S.Sign * (S.CKariN10 - S.CKashiN10) * S.Ritsu, 0) AS HaifuHasseiGaku10KessanNashi,
-           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN2 - S.CKashiN2) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN3 - S.CKashiN3) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN4 - S.CKashiN4) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN5 - S.CKashiN5) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN6 - S.CKashiN6) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN7 - S.CKashiN7) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN8 - S.CKashiN8) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN9 - S.CKashiN9) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN10 - S.CKashiN10) * S.Ritsu, 0) AS HaifuRuikeiGaku10KessanNashi,
+           H.HN10 AS HaifuHasseiGaku10KessanNashi,
+           H.HN1 + H.HN2 + H.HN3 + H.HN4 + H.HN5 + H.HN6 + H.HN7 + H.HN8 + H.HN9 + H.HN10 AS HaifuRuikeiGaku10KessanNashi,
            S.KariN11 AS KarikataHasseiGaku11KessanNashi,
            S.KashiN11 AS KashikataHasseiGaku11KessanNashi,
            S.Sign * (S.KariN11 - S.KashiN11) AS HasseiGaku11KessanNashi,
            S.Sign * (S.KariN1 - S.KashiN1) + S.Sign * (S.KariN2 - S.KashiN2) + S.Sign * (S.KariN3 - S.KashiN3) + S.Sign * (S.KariN4 - S.KashiN4) + S.Sign * (S.KariN5 - S.KashiN5) + S.Sign * (S.KariN6 - S.KashiN6) + S.Sign * (S.KariN7 - S.KashiN7) + S.Sign * (S.KariN8 - S.KashiN8) + S.Sign * (S.KariN9 - S.KashiN9) + S.Sign * (S.KariN10 - S.KashiN10) + S.Sign * (S.KariN11 - S.KashiN11) AS Zandaka11KessanNashi,
-           ROUND(S.Sign * (S.CKariN11 - S.CKashiN11) * S.Ritsu, 0) AS HaifuHasseiGaku11KessanNashi,
-           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN2 - S.CKashiN2) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN3 - S.CKashiN3) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN4 - S.CKashiN4) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN5 - S.CKashiN5) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN6 - S.CKashiN6) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN7 - S.CKashiN7) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN8 - S.CKashiN8) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN9 - S.CKashiN9) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN10 - S.CKashiN10) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN11 - S.CKashiN11) * S.Ritsu, 0) AS HaifuRuikeiGaku11KessanNashi,
+           H.HN11 AS HaifuHasseiGaku11KessanNashi,
+           H.HN1 + H.HN2 + H.HN3 + H.HN4 + H.HN5 + H.HN6 + H.HN7 + H.HN8 + H.HN9 + H.HN10 + H.HN11 AS HaifuRuikeiGaku11KessanNashi,
            S.KariN12 AS KarikataHasseiGaku12KessanNashi,
            S.KashiN12 AS KashikataHasseiGaku12KessanNashi,
            S.Sign * (S.KariN12 - S.KashiN12) AS HasseiGaku12KessanNashi,
            S.Sign * (S.KariN1 - S.KashiN1) + S.Sign * (S.KariN2 - S.KashiN2) + S.Sign * (S.KariN3 - S.KashiN3) + S.Sign * (S.KariN4 - S.KashiN4) + S.Sign * (S.KariN5 - S.KashiN5) + S.Sign * (S.KariN6 - S.KashiN6) + S.Sign * (S.KariN7 - S.KashiN7) + S.Sign * (S.KariN8 - S.KashiN8) + S.Sign * (S.KariN9 - S.KashiN9) + S.Sign * (S.KariN10 - S.KashiN10) + S.Sign * (S.KariN11 - S.KashiN11) + S.Sign * (S.KariN12 - S.KashiN12) AS Zandaka12KessanNashi,
-           ROUND(S.Sign * (S.CKariN12 - S.CKashiN12) * S.Ritsu, 0) AS HaifuHasseiGaku12KessanNashi,
-           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN2 - S.CKashiN2) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN3 - S.CKashiN3) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN4 - S.CKashiN4) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN5 - S.CKashiN5) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN6 - S.CKashiN6) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN7 - S.CKashiN7) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN8 - S.CKashiN8) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN9 - S.CKashiN9) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN10 - S.CKashiN10) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN11 - S.CKashiN11) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN12 - S.CKashiN12) * S.Ritsu, 0) AS HaifuRuikeiGaku12KessanNashi,
+           H.HN12 AS HaifuHasseiGaku12KessanNashi,
+           H.HN1 + H.HN2 + H.HN3 + H.HN4 + H.HN5 + H.HN6 + H.HN7 + H.HN8 + H.HN9 + H.HN10 + H.HN11 + H.HN12 AS HaifuRuikeiGaku12KessanNashi,
            S.KariN13 AS KarikataHasseiGaku13KessanNashi,
            S.KashiN13 AS KashikataHasseiGaku13KessanNashi,
            S.Sign * (S.KariN13 - S.KashiN13) AS HasseiGaku13KessanNashi,
            S.Sign * (S.KariN1 - S.KashiN1) + S.Sign * (S.KariN2 - S.KashiN2) + S.Sign * (S.KariN3 - S.KashiN3) + S.Sign * (S.KariN4 - S.KashiN4) + S.Sign * (S.KariN5 - S.KashiN5) + S.Sign * (S.KariN6 - S.KashiN6) + S.Sign * (S.KariN7 - S.KashiN7) + S.Sign * (S.KariN8 - S.KashiN8) + S.Sign * (S.KariN9 - S.KashiN9) + S.Sign * (S.KariN10 - S.KashiN10) + S.Sign * (S.KariN11 - S.KashiN11) + S.Sign * (S.KariN12 - S.KashiN12) + S.Sign * (S.KariN13 - S.KashiN13) AS Zandaka13KessanNashi,
-           ROUND(S.Sign * (S.CKariN13 - S.CKashiN13) * S.Ritsu, 0) AS HaifuHasseiGaku13KessanNashi,
-           ROUND(S.Sign * (S.CKariN1 - S.CKashiN1) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN2 - S.CKashiN2) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN3 - S.CKashiN3) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN4 - S.CKashiN4) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN5 - S.CKashiN5) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN6 - S.CKashiN6) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN7 - S.CKashiN7) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN8 - S.CKashiN8) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN9 - S.CKashiN9) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN10 - S.CKashiN10) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN11 - S.CKashiN11) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN12 - S.CKashiN12) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariN13 - S.CKashiN13) * S.Ritsu, 0) AS HaifuRuikeiGaku13KessanNashi,
+           H.HN13 AS HaifuHasseiGaku13KessanNashi,
+           H.HN1 + H.HN2 + H.HN3 + H.HN4 + H.HN5 + H.HN6 + H.HN7 + H.HN8 + H.HN9 + H.HN10 + H.HN11 + H.HN12 + H.HN13 AS HaifuRuikeiGaku13KessanNashi,
            S.KariF1 AS KarikataHasseiGaku1,
            S.KashiF1 AS KashikataHasseiGaku1,
            S.Sign * (S.KariF1 - S.KashiF1) AS HasseiGaku1,
            S.Sign * (S.KariF1 - S.KashiF1) AS Zandaka1,
-           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu, 0) AS HaifuHasseiGaku1,
-           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu, 0) AS HaifuRuikeiGaku1,
+           H.HF1 AS HaifuHasseiGaku1,
+           H.HF1 AS HaifuRuikeiGaku1,
            S.KariF2 AS KarikataHasseiGaku2,
            S.KashiF2 AS KashikataHasseiGaku2,
            S.Sign * (S.KariF2 - S.KashiF2) AS HasseiGaku2,
            S.Sign * (S.KariF1 - S.KashiF1) + S.Sign * (S.KariF2 - S.KashiF2) AS Zandaka2,
-           ROUND(S.Sign * (S.CKariF2 - S.CKashiF2) * S.Ritsu, 0) AS HaifuHasseiGaku2,
-           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF2 - S.CKashiF2) * S.Ritsu, 0) AS HaifuRuikeiGaku2,
+           H.HF2 AS HaifuHasseiGaku2,
+           H.HF1 + H.HF2 AS HaifuRuikeiGaku2,
            S.KariF3 AS KarikataHasseiGaku3,
            S.KashiF3 AS KashikataHasseiGaku3,
            S.Sign * (S.KariF3 - S.KashiF3) AS HasseiGaku3,
            S.Sign * (S.KariF1 - S.KashiF1) + S.Sign * (S.KariF2 - S.KashiF2) + S.Sign * (S.KariF3 - S.KashiF3) AS Zandaka3,
-           ROUND(S.Sign * (S.CKariF3 - S.CKashiF3) * S.Ritsu, 0) AS HaifuHasseiGaku3,
-           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF2 - S.CKashiF2) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF3 - S.CKashiF3) * S.Ritsu, 0) AS HaifuRuikeiGaku3,
+           H.HF3 AS HaifuHasseiGaku3,
+           H.HF1 + H.HF2 + H.HF3 AS HaifuRuikeiGaku3,
            S.KariF4 AS KarikataHasseiGaku4,
            S.KashiF4 AS KashikataHasseiGaku4,
            S.Sign * (S.KariF4 - S.KashiF4) AS HasseiGaku4,
            S.Sign * (S.KariF1 - S.KashiF1) + S.Sign * (S.KariF2 - S.KashiF2) + S.Sign * (S.KariF3 - S.KashiF3) + S.Sign * (S.KariF4 - S.KashiF4) AS Zandaka4,
-           ROUND(S.Sign * (S.CKariF4 - S.CKashiF4) * S.Ritsu, 0) AS HaifuHasseiGaku4,
-           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF2 - S.CKashiF2) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF3 - S.CKashiF3) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF4 - S.CKashiF4) * S.Ritsu, 0) AS HaifuRuikeiGaku4,
+           H.HF4 AS HaifuHasseiGaku4,
+           H.HF1 + H.HF2 + H.HF3 + H.HF4 AS HaifuRuikeiGaku4,
            S.KariF5 AS KarikataHasseiGaku5,
            S.KashiF5 AS KashikataHasseiGaku5,
            S.Sign * (S.KariF5 - S.KashiF5) AS HasseiGaku5,
            S.Sign * (S.KariF1 - S.KashiF1) + S.Sign * (S.KariF2 - S.KashiF2) + S.Sign * (S.KariF3 - S.KashiF3) + S.Sign * (S.KariF4 - S.KashiF4) + S.Sign * (S.KariF5 - S.KashiF5) AS Zandaka5,
-           ROUND(S.Sign * (S.CKariF5 - S.CKashiF5) * S.Ritsu, 0) AS HaifuHasseiGaku5,
-           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF2 - S.CKashiF2) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF3 - S.CKashiF3) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF4 - S.CKashiF4) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF5 - S.CKashiF5) * S.Ritsu, 0) AS HaifuRuikeiGaku5,
+           H.HF5 AS HaifuHasseiGaku5,
+           H.HF1 + H.HF2 + H.HF3 + H.HF4 + H.HF5 AS HaifuRuikeiGaku5,
            S.KariF6 AS KarikataHasseiGaku6,
            S.KashiF6 AS KashikataHasseiGaku6,
            S.Sign * (S.KariF6 - S.KashiF6) AS HasseiGaku6,
            S.Sign * (S.KariF1 - S.KashiF1) + S.Sign * (S.KariF2 - S.KashiF2) + S.Sign * (S.KariF3 - S.KashiF3) + S.Sign * (S.KariF4 - S.KashiF4) + S.Sign * (S.KariF5 - S.KashiF5) + S.Sign * (S.KariF6 - S.KashiF6) AS Zandaka6,
-           ROUND(S.Sign * (S.CKariF6 - S.CKashiF6) * S.Ritsu, 0) AS HaifuHasseiGaku6,
-           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF2 - S.CKashiF2) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF3 - S.CKashiF3) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF4 - S.CKashiF4) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF5 - S.CKashiF5) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF6 - S.CKashiF6) * S.Ritsu, 0) AS HaifuRuikeiGaku6,
+           H.HF6 AS HaifuHasseiGaku6,
+           H.HF1 + H.HF2 + H.HF3 + H.HF4 + H.HF5 + H.HF6 AS HaifuRuikeiGaku6,
            S.KariF7 AS KarikataHasseiGaku7,
            S.KashiF7 AS KashikataHasseiGaku7,
            S.Sign * (S.KariF7 - S.KashiF7) AS HasseiGaku7,
            S.Sign * (S.KariF1 - S.KashiF1) + S.Sign * (S.KariF2 - S.KashiF2) + S.Sign * (S.KariF3 - S.KashiF3) + S.Sign * (S.KariF4 - S.KashiF4) + S.Sign * (S.KariF5 - S.KashiF5) + S.Sign * (S.KariF6 - S.KashiF6) + S.Sign * (S.KariF7 - S.KashiF7) AS Zandaka7,
-           ROUND(S.Sign * (S.CKariF7 - S.CKashiF7) * S.Ritsu, 0) AS HaifuHasseiGaku7,
-           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF2 - S.CKashiF2) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF3 - S.CKashiF3) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF4 - S.CKashiF4) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF5 - S.CKashiF5) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF6 - S.CKashiF6) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF7 - S.CKashiF7) * S.Ritsu, 0) AS HaifuRuikeiGaku7,
+           H.HF7 AS HaifuHasseiGaku7,
+           H.HF1 + H.HF2 + H.HF3 + H.HF4 + H.HF5 + H.HF6 + H.HF7 AS HaifuRuikeiGaku7,
            S.KariF8 AS KarikataHasseiGaku8,
            S.KashiF8 AS KashikataHasseiGaku8,
            S.Sign * (S.KariF8 - S.KashiF8) AS HasseiGaku8,
            S.Sign * (S.KariF1 - S.KashiF1) + S.Sign * (S.KariF2 - S.KashiF2) + S.Sign * (S.KariF3 - S.KashiF3) + S.Sign * (S.KariF4 - S.KashiF4) + S.Sign * (S.KariF5 - S.KashiF5) + S.Sign * (S.KariF6 - S.KashiF6) + S.Sign * (S.KariF7 - S.KashiF7) + S.Sign * (S.KariF8 - S.KashiF8) AS Zandaka8,
-           ROUND(S.Sign * (S.CKariF8 - S.CKashiF8) * S.Ritsu, 0) AS HaifuHasseiGaku8,
-           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF2 - S.CKashiF2) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF3 - S.CKashiF3) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF4 - S.CKashiF4) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF5 - S.CKashiF5) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF6 - S.CKashiF6) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF7 - S.CKashiF7) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF8 - S.CKashiF8) * S.Ritsu, 0) AS HaifuRuikeiGaku8,
+           H.HF8 AS HaifuHasseiGaku8,
+           H.HF1 + H.HF2 + H.HF3 + H.HF4 + H.HF5 + H.HF6 + H.HF7 + H.HF8 AS HaifuRuikeiGaku8,
            S.KariF9 AS KarikataHasseiGaku9,
            S.KashiF9 AS KashikataHasseiGaku9,
            S.Sign * (S.KariF9 - S.KashiF9) AS HasseiGaku9,
            S.Sign * (S.KariF1 - S.KashiF1) + S.Sign * (S.KariF2 - S.KashiF2) + S.Sign * (S.KariF3 - S.KashiF3) + S.Sign * (S.KariF4 - S.KashiF4) + S.Sign * (S.KariF5 - S.KashiF5) + S.Sign * (S.KariF6 - S.KashiF6) + S.Sign * (S.KariF7 - S.KashiF7) + S.Sign * (S.KariF8 - S.KashiF8) + S.Sign * (S.KariF9 - S.KashiF9) AS Zandaka9,
-           ROUND(S.Sign * (S.CKariF9 - S.CKashiF9) * S.Ritsu, 0) AS HaifuHasseiGaku9,
-           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF2 - S.CKashiF2) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF3 - S.CKashiF3) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF4 - S.CKashiF4) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF5 - S.CKashiF5) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF6 - S.CKashiF6) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF7 - S.CKashiF7) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF8 - S.CKashiF8) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF9 - S.CKashiF9) * S.Ritsu, 0) AS HaifuRuikeiGaku9,
+           H.HF9 AS HaifuHasseiGaku9,
+           H.HF1 + H.HF2 + H.HF3 + H.HF4 + H.HF5 + H.HF6 + H.HF7 + H.HF8 + H.HF9 AS HaifuRuikeiGaku9,
            S.KariF10 AS KarikataHasseiGaku10,
            S.KashiF10 AS KashikataHasseiGaku10,
            S.Sign * (S.KariF10 - S.KashiF10) AS HasseiGaku10,
            S.Sign * (S.KariF1 - S.KashiF1) + S.Sign * (S.KariF2 - S.KashiF2) + S.Sign * (S.KariF3 - S.KashiF3) + S.Sign * (S.KariF4 - S.KashiF4) + S.Sign * (S.KariF5 - S.KashiF5) + S.Sign * (S.KariF6 - S.KashiF6) + S.Sign * (S.KariF7 - S.KashiF7) + S.Sign * (S.KariF8 - S.KashiF8) + S.Sign * (S.KariF9 - S.KashiF9) + S.Sign * (S.KariF10 - S.KashiF10) AS Zandaka10,
-           ROUND(S.Sign * (S.CKariF10 - S.CKashiF10) * S.Ritsu, 0) AS HaifuHasseiGaku10,
-           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF2 - S.CKashiF2) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF3 - S.CKashiF3) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF4 - S.CKashiF4) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF5 - S.CKashiF5) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF6 - S.CKashiF6) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF7 - S.CKashiF7) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF8 - S.CKashiF8) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF9 - S.CKashiF9) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF10 - S.CKashiF10) * S.Ritsu, 0) AS HaifuRuikeiGaku10,
+           H.HF10 AS HaifuHasseiGaku10,
+           H.HF1 + H.HF2 + H.HF3 + H.HF4 + H.HF5 + H.HF6 + H.HF7 + H.HF8 + H.HF9 + H.HF10 AS HaifuRuikeiGaku10,
            S.KariF11 AS KarikataHasseiGaku11,
            S.KashiF11 AS KashikataHasseiGaku11,
            S.Sign * (S.KariF11 - S.KashiF11) AS HasseiGaku11,
            S.Sign * (S.KariF1 - S.KashiF1) + S.Sign * (S.KariF2 - S.KashiF2) + S.Sign * (S.KariF3 - S.KashiF3) + S.Sign * (S.KariF4 - S.KashiF4) + S.Sign * (S.KariF5 - S.KashiF5) + S.Sign * (S.KariF6 - S.KashiF6) + S.Sign * (S.KariF7 - S.KashiF7) + S.Sign * (S.KariF8 - S.KashiF8) + S.Sign * (S.KariF9 - S.KashiF9) + S.Sign * (S.KariF10 - S.KashiF10) + S.Sign * (S.KariF11 - S.KashiF11) AS Zandaka11,
-           ROUND(S.Sign * (S.CKariF11 - S.CKashiF11) * S.Ritsu, 0) AS HaifuHasseiGaku11,
-           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF2 - S.CKashiF2) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF3 - S.CKashiF3) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF4 - S.CKashiF4) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF5 - S.CKashiF5) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF6 - S.CKashiF6) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF7 - S.CKashiF7) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF8 - S.CKashiF8) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF9 - S.CKashiF9) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF10 - S.CKashiF10) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF11 - S.CKashiF11) * S.Ritsu, 0) AS HaifuRuikeiGaku11,
+           H.HF11 AS HaifuHasseiGaku11,
+           H.HF1 + H.HF2 + H.HF3 + H.HF4 + H.HF5 + H.HF6 + H.HF7 + H.HF8 + H.HF9 + H.HF10 + H.HF11 AS HaifuRuikeiGaku11,
            S.KariF12 AS KarikataHasseiGaku12,
            S.KashiF12 AS KashikataHasseiGaku12,
            S.Sign * (S.KariF12 - S.KashiF12) AS HasseiGaku12,
            S.Sign * (S.KariF1 - S.KashiF1) + S.Sign * (S.KariF2 - S.KashiF2) + S.Sign * (S.KariF3 - S.KashiF3) + S.Sign * (S.KariF4 - S.KashiF4) + S.Sign * (S.KariF5 - S.KashiF5) + S.Sign * (S.KariF6 - S.KashiF6) + S.Sign * (S.KariF7 - S.KashiF7) + S.Sign * (S.KariF8 - S.KashiF8) + S.Sign * (S.KariF9 - S.KashiF9) + S.Sign * (S.KariF10 - S.KashiF10) + S.Sign * (S.KariF11 - S.KashiF11) + S.Sign * (S.KariF12 - S.KashiF12) AS Zandaka12,
-           ROUND(S.Sign * (S.CKariF12 - S.CKashiF12) * S.Ritsu, 0) AS HaifuHasseiGaku12,
-           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF2 - S.CKashiF2) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF3 - S.CKashiF3) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF4 - S.CKashiF4) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF5 - S.CKashiF5) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF6 - S.CKashiF6) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF7 - S.CKashiF7) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF8 - S.CKashiF8) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF9 - S.CKashiF9) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF10 - S.CKashiF10) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF11 - S.CKashiF11) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF12 - S.CKashiF12) * S.Ritsu, 0) AS HaifuRuikeiGaku12,
+           H.HF12 AS HaifuHasseiGaku12,
+           H.HF1 + H.HF2 + H.HF3 + H.HF4 + H.HF5 + H.HF6 + H.HF7 + H.HF8 + H.HF9 + H.HF10 + H.HF11 + H.HF12 AS HaifuRuikeiGaku12,
            S.KariF13 AS KarikataHasseiGaku13,
            S.KashiF13 AS KashikataHasseiGaku13,
            S.Sign * (S.KariF13 - S.KashiF13) AS HasseiGaku13,
            S.Sign * (S.KariF1 - S.KashiF1) + S.Sign * (S.KariF2 - S.KashiF2) + S.Sign * (S.KariF3 - S.KashiF3) + S.Sign * (S.KariF4 - S.KashiF4) + S.Sign * (S.KariF5 - S.KashiF5) + S.Sign * (S.KariF6 - S.KashiF6) + S.Sign * (S.KariF7 - S.KashiF7) + S.Sign * (S.KariF8 - S.KashiF8) + S.Sign * (S.KariF9 - S.KashiF9) + S.Sign * (S.KariF10 - S.KashiF10) + S.Sign * (S.KariF11 - S.KashiF11) + S.Sign * (S.KariF12 - S.KashiF12) + S.Sign * (S.KariF13 - S.KashiF13) AS Zandaka13,
-           ROUND(S.Sign * (S.CKariF13 - S.CKashiF13) * S.Ritsu, 0) AS HaifuHasseiGaku13,
-           ROUND(S.Sign * (S.CKariF1 - S.CKashiF1) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF2 - S.CKashiF2) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF3 - S.CKashiF3) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF4 - S.CKashiF4) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF5 - S.CKashiF5) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF6 - S.CKashiF6) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF7 - S.CKashiF7) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF8 - S.CKashiF8) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF9 - S.CKashiF9) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF10 - S.CKashiF10) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF11 - S.CKashiF11) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF12 - S.CKashiF12) * S.Ritsu, 0) + ROUND(S.Sign * (S.CKariF13 - S.CKashiF13) * S.Ritsu, 0) AS HaifuRuikeiGaku13
-      FROM (SELECT P.KyotsuhiBumonNaibuID, P.BumonNaibuID, P.KamokuNaibuID, P.Ritsu, P.Sign,
+           H.HF13 AS HaifuHasseiGaku13,
+           H.HF1 + H.HF2 + H.HF3 + H.HF4 + H.HF5 + H.HF6 + H.HF7 + H.HF8 + H.HF9 + H.HF10 + H.HF11 + H.HF12 + H.HF13 AS HaifuRuikeiGaku13
+      FROM (SELECT P.KyotsuhiBumonNaibuID, P.BumonNaibuID, P.KamokuNaibuID, P.Sign,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 1 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN1,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 1 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN1,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 1 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF1,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 1 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF1,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 1 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS CKariN1,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 1 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS CKashiN1,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 1 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS CKariF1,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 1 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS CKashiF1,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 2 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN2,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 2 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN2,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 2 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF2,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 2 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF2,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 2 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS CKariN2,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 2 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS CKashiN2,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 2 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS CKariF2,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 2 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS CKashiF2,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 3 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN3,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 3 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN3,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 3 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF3,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 3 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF3,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 3 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS CKariN3,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 3 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS CKashiN3,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 3 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS CKariF3,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 3 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS CKashiF3,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 4 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN4,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 4 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN4,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 4 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF4,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 4 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF4,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 4 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS CKariN4,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 4 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS CKashiN4,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 4 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS CKariF4,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 4 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS CKashiF4,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 5 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN5,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 5 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN5,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 5 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF5,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 5 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF5,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 5 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS CKariN5,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 5 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS CKashiN5,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 5 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS CKariF5,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 5 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS CKashiF5,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 6 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN6,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 6 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN6,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 6 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF6,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 6 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF6,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 6 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS CKariN6,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 6 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS CKashiN6,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 6 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS CKariF6,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 6 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS CKashiF6,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 7 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN7,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 7 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN7,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 7 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF7,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 7 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF7,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 7 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS CKariN7,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 7 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS CKashiN7,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 7 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS CKariF7,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 7 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS CKashiF7,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 8 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN8,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 8 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN8,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 8 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF8,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 8 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF8,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 8 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS CKariN8,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 8 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS CKashiN8,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 8 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS CKariF8,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 8 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS CKashiF8,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 9 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN9,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 9 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN9,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 9 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF9,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 9 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF9,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 9 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS CKariN9,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 9 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS CKashiN9,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 9 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS CKariF9,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 9 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS CKashiF9,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 10 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN10,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 10 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN10,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 10 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF10,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 10 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF10,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 10 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS CKariN10,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 10 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS CKashiN10,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 10 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS CKariF10,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 10 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS CKashiF10,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 11 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN11,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 11 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN11,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 11 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF11,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 11 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF11,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 11 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS CKariN11,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 11 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS CKashiN11,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 11 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS CKariF11,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 11 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS CKashiF11,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 12 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN12,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 12 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN12,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 12 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF12,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 12 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF12,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 12 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS CKariN12,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 12 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS CKashiN12,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 12 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS CKariF12,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 12 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS CKashiF12,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 13 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS KariN13,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 13 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS KashiN13,
                ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 13 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS KariF13,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 13 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF13,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 13 AND L.KessanNashi = 1 THEN L.Kari END), 0) AS CKariN13,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 13 AND L.KessanNashi = 1 THEN L.Kashi END), 0) AS CKashiN13,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 13 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kari END), 0) AS CKariF13,
-               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.KyotsuhiBumonNaibuID AND L.Tsukisu = 13 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS CKashiF13
-              FROM (SELECT R.BumonNaibuID AS KyotsuhiBumonNaibuID, R.HaihusakiBumonNaibuID AS BumonNaibuID, R.KamokuNaibuID,
-                           ISNULL(R.Haifuritsu, 0) AS Ritsu, CASE WHEN K0.KariKashiKbn = '1' THEN -1 ELSE 1 END AS Sign
-                      FROM M_ZaiBumonHaifuritsu AS R
-                      JOIN M_CmmZaiKomonsakiBumonInfo AS KB ON KB.JimushoID = R.JimushoID AND KB.NaibuID = R.NaibuID
-                                                           AND KB.BumonNaibuID = R.BumonNaibuID AND KB.KyotsuhiBumon = 1
-                      JOIN M_ZaiKanjoKamoku AS K0 ON K0.JimushoID = R.JimushoID AND K0.NaibuID = R.NaibuID AND K0.KamokuNaibuID = R.KamokuNaibuID
-                     WHERE R.JimushoID = @JimushoID AND R.NaibuID = @NaibuID
-                    UNION
-                    SELECT R.BumonNaibuID, R.BumonNaibuID, R.KamokuNaibuID, 0, CASE WHEN K0.KariKashiKbn = '1' THEN -1 ELSE 1 END
-                      FROM M_ZaiBumonHaifuritsu AS R
-                      JOIN M_CmmZaiKomonsakiBumonInfo AS KB ON KB.JimushoID = R.JimushoID AND KB.NaibuID = R.NaibuID
-                                                           AND KB.BumonNaibuID = R.BumonNaibuID AND KB.KyotsuhiBumon = 1
-                      JOIN M_ZaiKanjoKamoku AS K0 ON K0.JimushoID = R.JimushoID AND K0.NaibuID = R.NaibuID AND K0.KamokuNaibuID = R.KamokuNaibuID
-                     WHERE R.JimushoID = @JimushoID AND R.NaibuID = @NaibuID) AS P
-              LEFT JOIN (SELECT * FROM UF_ZaiFwGetShiwakeTsukiMeisai(@JimushoID, @NaibuID, @KiKbn)
-                         UNION ALL SELECT * FROM UF_ZaiFw2GetBumonNyuryokuMeisai(@JimushoID, @NaibuID, @KiKbn)) AS L
-                ON L.KamokuNaibuID = P.KamokuNaibuID AND (L.BumonNaibuID = P.BumonNaibuID OR L.BumonNaibuID = P.KyotsuhiBumonNaibuID)
-             GROUP BY P.KyotsuhiBumonNaibuID, P.BumonNaibuID, P.KamokuNaibuID, P.Ritsu, P.Sign) AS S
+               ISNULL(SUM(CASE WHEN L.BumonNaibuID = P.BumonNaibuID AND L.Tsukisu = 13 AND (@KessanShiwake IN ('True', '1') OR L.KessanNashi = 1) THEN L.Kashi END), 0) AS KashiF13
+              FROM P
+              LEFT JOIN L ON L.KamokuNaibuID = P.KamokuNaibuID AND L.BumonNaibuID = P.BumonNaibuID
+             GROUP BY P.KyotsuhiBumonNaibuID, P.BumonNaibuID, P.KamokuNaibuID, P.Sign) AS S
+      JOIN (SELECT D.KyotsuhiBumonNaibuID, D.BumonNaibuID, D.KamokuNaibuID,
+                   SUM(CASE WHEN D.KessanNashi = 1 AND D.Tsukisu = 1 THEN D.Gaku END) AS HN1, SUM(CASE WHEN D.KessanNashi = 0 AND D.Tsukisu = 1 THEN D.Gaku END) AS HF1,
+                   SUM(CASE WHEN D.KessanNashi = 1 AND D.Tsukisu = 2 THEN D.Gaku END) AS HN2, SUM(CASE WHEN D.KessanNashi = 0 AND D.Tsukisu = 2 THEN D.Gaku END) AS HF2,
+                   SUM(CASE WHEN D.KessanNashi = 1 AND D.Tsukisu = 3 THEN D.Gaku END) AS HN3, SUM(CASE WHEN D.KessanNashi = 0 AND D.Tsukisu = 3 THEN D.Gaku END) AS HF3,
+                   SUM(CASE WHEN D.KessanNashi = 1 AND D.Tsukisu = 4 THEN D.Gaku END) AS HN4, SUM(CASE WHEN D.KessanNashi = 0 AND D.Tsukisu = 4 THEN D.Gaku END) AS HF4,
+                   SUM(CASE WHEN D.KessanNashi = 1 AND D.Tsukisu = 5 THEN D.Gaku END) AS HN5, SUM(CASE WHEN D.KessanNashi = 0 AND D.Tsukisu = 5 THEN D.Gaku END) AS HF5,
+                   SUM(CASE WHEN D.KessanNashi = 1 AND D.Tsukisu = 6 THEN D.Gaku END) AS HN6, SUM(CASE WHEN D.KessanNashi = 0 AND D.Tsukisu = 6 THEN D.Gaku END) AS HF6,
+                   SUM(CASE WHEN D.KessanNashi = 1 AND D.Tsukisu = 7 THEN D.Gaku END) AS HN7, SUM(CASE WHEN D.KessanNashi = 0 AND D.Tsukisu = 7 THEN D.Gaku END) AS HF7,
+                   SUM(CASE WHEN D.KessanNashi = 1 AND D.Tsukisu = 8 THEN D.Gaku END) AS HN8, SUM(CASE WHEN D.KessanNashi = 0 AND D.Tsukisu = 8 THEN D.Gaku END) AS HF8,
+                   SUM(CASE WHEN D.KessanNashi = 1 AND D.Tsukisu = 9 THEN D.Gaku END) AS HN9, SUM(CASE WHEN D.KessanNashi = 0 AND D.Tsukisu = 9 THEN D.Gaku END) AS HF9,
+                   SUM(CASE WHEN D.KessanNashi = 1 AND D.Tsukisu = 10 THEN D.Gaku END) AS HN10, SUM(CASE WHEN D.KessanNashi = 0 AND D.Tsukisu = 10 THEN D.Gaku END) AS HF10,
+                   SUM(CASE WHEN D.KessanNashi = 1 AND D.Tsukisu = 11 THEN D.Gaku END) AS HN11, SUM(CASE WHEN D.KessanNashi = 0 AND D.Tsukisu = 11 THEN D.Gaku END) AS HF11,
+                   SUM(CASE WHEN D.KessanNashi = 1 AND D.Tsukisu = 12 THEN D.Gaku END) AS HN12, SUM(CASE WHEN D.KessanNashi = 0 AND D.Tsukisu = 12 THEN D.Gaku END) AS HF12,
+                   SUM(CASE WHEN D.KessanNashi = 1 AND D.Tsukisu = 13 THEN D.Gaku END) AS HN13, SUM(CASE WHEN D.KessanNashi = 0 AND D.Tsukisu = 13 THEN D.Gaku END) AS HF13
+              FROM (SELECT H0.KyotsuhiBumonNaibuID, H0.BumonNaibuID, H0.KamokuNaibuID, H0.KessanNashi, H0.Tsukisu,
+                           H0.Gaku - CASE WHEN H0.HaifuGakuKbn = '1' THEN LAG(H0.Gaku, 1, 0) OVER (PARTITION BY H0.KyotsuhiBumonNaibuID, H0.BumonNaibuID, H0.KamokuNaibuID, H0.KessanNashi ORDER BY H0.Tsukisu) ELSE 0 END AS Gaku
+                      FROM Haifu AS H0) AS D
+             GROUP BY D.KyotsuhiBumonNaibuID, D.BumonNaibuID, D.KamokuNaibuID) AS H
+        ON H.KyotsuhiBumonNaibuID = S.KyotsuhiBumonNaibuID AND H.BumonNaibuID = S.BumonNaibuID AND H.KamokuNaibuID = S.KamokuNaibuID
       JOIN M_CmmZaiKomonsakiBumonInfo AS B ON B.JimushoID = @JimushoID AND B.NaibuID = @NaibuID AND B.BumonNaibuID = S.BumonNaibuID
       JOIN M_ZaiKanjoKamoku AS K ON K.JimushoID = @JimushoID AND K.NaibuID = @NaibuID AND K.KamokuNaibuID = S.KamokuNaibuID
 )
