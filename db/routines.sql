@@ -3384,6 +3384,8 @@ GO
 -- next year for a voucher after the year's end (019 frmZaiSpTsukiShitei reads 13 with a next-year month so). The stored
 -- balances are then recalculated from the journal (UP_ZaiFw2ZandakaCalc): the department balances
 -- (M_ZaiBumonKamokuZandaka), which 05-37 shows and 05-54 looks for, are kept from the vouchers as they are saved.
+-- A voucher's entry note (T_ZaiFusenTemp, one a save) replaces its note (M_ZaiFusen, by the voucher's serial number), or
+-- takes it off when the note was removed (DeleteKbn); a voucher with no entry note keeps its note.
 -- @ProcessKbn is taken and not used.
 CREATE PROCEDURE UP_ZaiSwShiwakeWriteKariDBToHonDB
     @JimushoID nvarchar(20),
@@ -3415,6 +3417,13 @@ SELECT H.JimushoID, H.NaibuID, R.SerialNumber,
   FROM T_ZaiHistoryTemp AS H
   JOIN #Restore AS R ON R.DenpyoKanriNumber = H.DenpyoKanriNumber
  WHERE H.JimushoID = @JimushoID AND H.NaibuID = @NaibuID;
+DELETE FROM M_ZaiFusen WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID
+   AND SerialNumber IN (SELECT R.SerialNumber FROM #Restore AS R JOIN T_ZaiFusenTemp AS F ON F.DenpyoKanriNumber = R.DenpyoKanriNumber AND F.JimushoID = @JimushoID AND F.NaibuID = @NaibuID);
+INSERT INTO M_ZaiFusen (JimushoID, NaibuID, SerialNumber, FusenColorKbn, FusenText, FusenTitle, LastUpdateUserID, LastUpdateTime)
+SELECT F.JimushoID, F.NaibuID, R.SerialNumber, CAST(F.FusenColorKbn AS nvarchar(2)), F.FusenText, F.FusenTitle, @UpdateUserID, GETDATE()
+  FROM T_ZaiFusenTemp AS F
+  JOIN #Restore AS R ON R.DenpyoKanriNumber = F.DenpyoKanriNumber
+ WHERE F.JimushoID = @JimushoID AND F.NaibuID = @NaibuID AND ISNULL(F.DeleteKbn, 0) = 0;
 DELETE FROM T_ZaiFusenTemp WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND DenpyoKanriNumber IN (SELECT R.DenpyoKanriNumber FROM #Restore AS R);
 DELETE FROM T_ZaiHistoryTemp WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND DenpyoKanriNumber IN (SELECT R.DenpyoKanriNumber FROM #Restore AS R);
 DELETE FROM T_ZaiShiwakeDenpyoTemp WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND DenpyoKanriNumber IN (SELECT R.DenpyoKanriNumber FROM #Restore AS R);
