@@ -45,8 +45,8 @@ Namespace Jalnorex.Ixvorio.Framework.UI
         Public Sub New()
             MyBase.New()
             Me.KeyPreview = True
-            ' FormController で開く画面は、開く元の画面のユーザーコンテキストを生成時から持ちます
-            m_UserContext = FormController.OpeningUserContext
+            ' FormController で開く画面は開く元の画面の、New で生成する画面はプログラムの今の画面のユーザーコンテキストを生成時から持ちます
+            m_UserContext = If(FormController.OpeningUserContext, FormController.Instance.CurrentUserContext())
         End Sub
 
         ''' <summary>ログイン中のユーザー・顧問先の情報</summary>

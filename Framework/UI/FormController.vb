@@ -119,6 +119,16 @@ Namespace Jalnorex.Ixvorio.Framework.UI
             End Get
         End Property
 
+        ''' <summary>
+        ''' プログラムの今の画面(アクティブな画面、なければ最後に開いた画面)のユーザーコンテキスト(ほかの画面が開いている間に
+        ''' New で生成した画面が生成時から持ちます。ShowDialog の Prepare より前の InitializeComponent で読まれるため)
+        ''' </summary>
+        Friend Function CurrentUserContext() As UserContextData
+            Dim current As FormBase = TryCast(Form.ActiveForm, FormBase)
+            If current Is Nothing Then current = m_Nodes.Select(Function(n) n.Form).LastOrDefault(Function(f) f IsNot Nothing AndAlso Not f.IsDisposed)
+            Return If(current Is Nothing, Nothing, current.UserContext)
+        End Function
+
         Private Function CreateForm(ByVal formID As String, ByVal parent As Form) As FormBase
             Dim t As Type = FindFormType(formID)
             If t Is Nothing Then Return Nothing

@@ -383,12 +383,26 @@ namespace SqlServerStandIn
             fmtOnly = true;
             var shape = Run(select, false);
             fmtOnly = saved;
+            var items = SqlRewrite.SplitCommas(st, st[1].IsAny("DISTINCT", "ALL") ? 2 : 1, into);
+            for (int i = 0; i < shape.Decls.Length && items.Count == shape.Decls.Length; i++) shape.Decls[i] ??= IntLiteralType(items[i]);
             var cols = shape.Names.Select((n, i) => "\"" + n.Replace("\"", "\"\"") + "\" " + (shape.Decls[i] ?? "")
                 + (SqlRewrite.IsCharType(shape.Decls[i]) ? " COLLATE TSQL" : SqlRewrite.IsDateType(shape.Decls[i]) ? " COLLATE TSQL_DT" : ""));
             bool temp = target.T.StartsWith("#");
             Exec("CREATE " + (temp ? "TEMP " : "") + "TABLE " + target + " (" + string.Join(", ", cols) + ")");
             var r = Run("INSERT INTO " + target + " " + select, true);
             w.Done(done, more | TokenWriter.DoneCount, TokenWriter.CmdSelect, r.Changes);
+        }
+
+        /// <summary>
+        /// "int" for a select item that is an integer literal (0 AS name, name = 0), which SQLite declares no type for: SQL Server
+        /// gives the SELECT INTO column the literal's type, so a later '1' set into it is stored as 1.
+        /// </summary>
+        static string IntLiteralType(List<Tok> item)
+        {
+            var e = item.Count > 2 && item[0].IsName && item[1].IsOp("=") ? item.Skip(2).ToList() : item.TakeWhile(x => !x.Is("AS")).ToList();
+            if (e.Count == 2 && e[1].IsName) e.RemoveAt(1);
+            if (e.Count == 2 && (e[0].IsOp("-") || e[0].IsOp("+"))) e.RemoveAt(0);
+            return e.Count == 1 && e[0].K == K.Num && int.TryParse(e[0].T, out _) ? "int" : null;
         }
 
         /// <summary>SELECT @a = expr, @b = expr [FROM ...]: the variables take the values of the last row.</summary>

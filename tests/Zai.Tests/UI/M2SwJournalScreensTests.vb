@@ -15,7 +15,7 @@ Imports Jalnorex.Ixvorio.Framework.DataAccess
 Public Class M2SwJournalScreensTests
 
     ''' <summary>The journal screen's input style (0 the journal) is the client's last choice: each test starts from it.</summary>
-    Private Shared ReadOnly JournalStyle As Object()() = {New Object() {"M_ZaiBasicInfo", "ShiwakeInputStyleKbn", "0"}}
+    Friend Shared ReadOnly JournalStyle As Object()() = {New Object() {"M_ZaiBasicInfo", "ShiwakeInputStyleKbn", "0"}}
 
     ''' <summary>
     ''' 入力形態 > 出納帳: cash book 111 with May chosen, a receipt of 8,888 from 売上高 typed with Enter through each field of
@@ -523,7 +523,7 @@ Public Class M2SwJournalScreensTests
     End Sub
 
     ''' <summary>Chooses May on the screen's month selector, unless the screen opened on a month (the one last chosen).</summary>
-    Private Shared Sub ClickMay(screen As Form)
+    Friend Shared Sub ClickMay(screen As Form)
         Dim may As Control = screen.Controls.Find("Button2", True).Single()
         If CInt(CallByName(Field(Of Object)(screen, "GetsujiSelector1"), "GetSelectedCount", CallType.Method)) > 0 Then Return
         Cursor.Position = may.PointToScreen(New Point(may.Width \ 2, may.Height \ 2))
