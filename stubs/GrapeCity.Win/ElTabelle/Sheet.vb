@@ -443,10 +443,13 @@ Namespace GrapeCity.Win.ElTabelle
             Next
             For i As Integer = 0 To rws - 1
                 Dim r As Row = Rows.Find(i)
-                If r IsNot Nothing AndAlso View.Rows(i).Height <> Math.Max(View.Rows(i).MinimumHeight, r.Height) Then View.Rows(i).Height = Math.Max(View.Rows(i).MinimumHeight, r.Height)
-                If r IsNot Nothing AndAlso View.Rows(i).Visible = r.Hidden Then
+                ' a row with no settings of its own takes its template row's height (a multi-row sheet's; 0 hides it)
+                Dim height As Integer = If(r IsNot Nothing, r.Height, TemplateRowHeight(i))
+                Dim hidden As Boolean = If(r IsNot Nothing, r.Hidden, height = 0)
+                If height > 0 AndAlso View.Rows(i).Height <> Math.Max(View.Rows(i).MinimumHeight, height) Then View.Rows(i).Height = Math.Max(View.Rows(i).MinimumHeight, height)
+                If height >= 0 AndAlso View.Rows(i).Visible = hidden Then
                     If View.CurrentCell IsNot Nothing AndAlso View.CurrentCell.RowIndex = i Then View.CurrentCell = Nothing
-                    View.Rows(i).Visible = Not r.Hidden
+                    View.Rows(i).Visible = Not hidden
                 End If
             Next
             ' row-header captions the code gave (a month or row number) are shown in a header column
@@ -493,6 +496,11 @@ Namespace GrapeCity.Win.ElTabelle
         ''' <summary>Whether a view cell's template cell is locked (a multi-row sheet's template locks every record's cell there)</summary>
         Friend Overridable Function TemplateLocked(ByVal row As Integer, ByVal column As Integer) As Boolean
             Return False
+        End Function
+
+        ''' <summary>Height a view row takes from the grid's template (a multi-row sheet's row the template sets: 0 hides it; -1 none)</summary>
+        Friend Overridable Function TemplateRowHeight(ByVal row As Integer) As Integer
+            Return -1
         End Function
 
         ''' <summary>Whether a view cell can be made the current one by a move between cells (its column shown, the cell activatable)</summary>
@@ -1610,18 +1618,20 @@ Namespace GrapeCity.Win.ElTabelle
             End Set
         End Property
 
-        Private ReadOnly m_RowHeights As New Dictionary(Of Integer, Integer)()
+        Friend ReadOnly RowHeights As New Dictionary(Of Integer, Integer)()
+        ''' <summary>The cells whose rows these share (a template's row headers share its cells' rows)</summary>
+        Friend RowsOf As TemplateCells
         Friend ReadOnly ColumnWidths As New Dictionary(Of Integer, Integer)()
 
         Public Function GetRowHeight(ByVal row As Integer) As Integer
             Dim h As Integer
-            If m_RowHeights.TryGetValue(row, h) Then Return h
+            If RowHeights.TryGetValue(row, h) Then Return h
             Return RowHeight
         End Function
 
         ''' <summary>Sets the height of one row of the template</summary>
         Public Sub SetRowHeight(ByVal row As Integer, ByVal height As Integer)
-            m_RowHeights(row) = height
+            RowHeights(row) = height
         End Sub
 
         ''' <summary>Sets the width of one column of the template (applied to the grid with the template)</summary>
@@ -1712,6 +1722,8 @@ Namespace GrapeCity.Win.ElTabelle
                     If row >= MaxRows Then MaxRows = row + 1
                 End If
                 c.Key = GetKey(column, row)
+                ' a row header is as high as its template row where the template sets that row's height
+                If RowsOf IsNot Nothing AndAlso RowsOf.RowHeights.ContainsKey(row) Then c.Size = New Size(c.Size.Width, RowsOf.RowHeights(row))
                 Return DirectCast(c, TCell)
             End Get
         End Property
@@ -1780,6 +1792,9 @@ Namespace GrapeCity.Win.ElTabelle
                 c.DataField = kv.Value.DataField : c.Enabled = kv.Value.Enabled
                 target.m_Cells(kv.Key) = c
             Next
+            For Each kv As KeyValuePair(Of Integer, Integer) In RowHeights
+                target.RowHeights(kv.Key) = kv.Value
+            Next
             target.m_MaxColumns = m_MaxColumns : target.MaxRows = MaxRows : target.RowHeight = RowHeight
             Return target
         End Function
@@ -1792,6 +1807,9 @@ Namespace GrapeCity.Win.ElTabelle
         Public Property ColumnHeaders As New TemplateCells()
         Public Property RowHeaders As New TemplateCells()
         Public ReadOnly Property ColumnWidths As New Dictionary(Of Integer, Integer)()
+        Public Sub New()
+            RowHeaders.RowsOf = Cells
+        End Sub
         Public Function Clone() As Object Implements ICloneable.Clone
             Dim t As New Template()
             Cells.CopyTo(t.Cells) : ColumnHeaders.CopyTo(t.ColumnHeaders) : RowHeaders.CopyTo(t.RowHeaders)
@@ -2068,6 +2086,11 @@ Namespace GrapeCity.Win.ElTabelle
         Friend Overrides Function TemplateLocked(ByVal row As Integer, ByVal column As Integer) As Boolean
             Dim t As Cell = m_Template.Cells.FindTemplateCell(row Mod RowsPerMRow, column)
             Return t IsNot Nothing AndAlso t.Lock
+        End Function
+
+        Friend Overrides Function TemplateRowHeight(ByVal row As Integer) As Integer
+            Dim h As Integer
+            Return If(m_Template.Cells.RowHeights.TryGetValue(row Mod RowsPerMRow, h), h, -1)
         End Function
 
         <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>

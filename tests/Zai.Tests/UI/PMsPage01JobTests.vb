@@ -13,12 +13,12 @@ Public Class PMsPage01JobTests
 
     ''' <summary>
     ''' 01-31: the first page names the basic account system; 次へ shows the tax page with its choices, the check-level
-    ''' captions drawn, and no 適格請求書発行事業者前 tab (the client has no early-application row); 次へ again leaves it
-    ''' for the processing page.
+    ''' captions drawn and チェックする（推奨） chosen, and no 適格請求書発行事業者前 tab (the client has no early-application
+    ''' row); 次へ again leaves it for the processing page.
     ''' </summary>
     <Fact>
     Public Sub BasicInfoTaxPageShowsItsChoicesAndIsLeft()
-        Dim system As String = Nothing, taxPage As String = Nothing, drawn As String = Nothing, nextPage As String = Nothing, beforeTab As Boolean = True
+        Dim system As String = Nothing, taxPage As String = Nothing, drawn As String = Nothing, nextPage As String = Nothing, beforeTab As Boolean = True, checkLevel As String = Nothing
         Dim job As New BMenuJob(Function(f) False)
         job.Run("mnuMsBasicInfoInput", Sub(screen)
                                            Dim tree = DirectCast(screen, TreeInputBase2)
@@ -34,6 +34,7 @@ Public Class PMsPage01JobTests
                                                                                                Return CStr(Enumerable.Range(20, b.Width - 20).Any(Function(x) Enumerable.Range(0, b.Height).Any(Function(y) Math.Abs(CInt(bmp.GetPixel(x, y).R) - b.BackColor.R) + Math.Abs(CInt(bmp.GetPixel(x, y).G) - b.BackColor.G) + Math.Abs(CInt(bmp.GetPixel(x, y).B) - b.BackColor.B) > 150)))
                                                                                            End Using
                                                                                        End Function))
+                                           checkLevel = String.Join(",", {"0", "1", "2"}.Where(Function(n) DirectCast(tree.CurrentPage.Controls.Find("optShiwakeKazeiCheckLevelKbn" & n, True).Single(), RadioButton).Checked))
                                            ' A client with no early-application row (its year after the invoice start) has only the settings after it: no 適格請求書発行事業者前 tab to click.
                                            Dim before As Button = ButtonCaptioned(tree.CurrentPage.Controls.Find("tabInvoceSetting", True).Single(), "適格請求書発行事業者前")
                                            beforeTab = before IsNot Nothing AndAlso before.Visible
@@ -45,6 +46,7 @@ Public Class PMsPage01JobTests
         Assert.Equal("一般法人", system)
         Assert.Equal("frmZaiMsBasicShohizeiSettei shown", taxPage)
         Assert.Equal("True,True,True", drawn)
+        Assert.Equal("0", checkLevel)
         Assert.False(beforeTab, "the 適格請求書発行事業者前 tab is offered")
         Assert.DoesNotContain(job.Messages, Function(m) m.Contains("エラー"))
         Assert.Equal("frmZaiMsBasicShoriSettei", nextPage)
