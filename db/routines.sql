@@ -3377,8 +3377,10 @@ GO
 -- (M_ZaiShiwakeDenpyo): a voucher with a SerialNumber replaces that journal row, a new one gets the client's next serial
 -- numbers in entry order; the entry's history rows (T_ZaiHistoryTemp) go to the voucher's history (M_ZaiHistory, Renban after
 -- its last one), which 13-34's erase numbers on from; the entry rows and their notes and history are removed. The
--- result (the table SerialNumberData) lists the JimushoID, NaibuID and SerialNumber of every voucher written (083
--- frmZaiSwShiwakeInputBase.8.vb reads the three). The client's last processed month (M_ZaiBasicInfo.SaishuShoriTsukiToki,
+-- result (the table SerialNumberData) lists the JimushoID, NaibuID and SerialNumber of every voucher written for @UserID
+-- (019 frmZaiSpIjyoRestoreShori counts them); for the journal screens only of those written under another number than
+-- their list gave them (083: a new voucher the list's largest number plus one, in the order typed), as
+-- frmZaiSwShiwakeInputBase.8.vb reads them. The client's last processed month (M_ZaiBasicInfo.SaishuShoriTsukiToki,
 -- SaishuShoriTsukiYokuki, which the menu, the month dialogs and 02-38's upper bound read) becomes the month of its latest
 -- voucher, as 031 ZaiTransferLogic records it at the year's transfer: that month of the year, or 13 and the month of the
 -- next year for a voucher after the year's end (019 frmZaiSpTsukiShitei reads 13 with a next-year month so). The stored
@@ -3394,6 +3396,9 @@ CREATE PROCEDURE UP_ZaiSwShiwakeWriteKariDBToHonDB
     @ProcessKbn int
 AS
 SELECT T.DenpyoKanriNumber,
+       CASE WHEN ISNULL(T.SerialNumber, 0) > 0 THEN T.SerialNumber
+            ELSE (SELECT ISNULL(MAX(D.SerialNumber), 0) FROM M_ZaiShiwakeDenpyo AS D WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID)
+                 + ROW_NUMBER() OVER (PARTITION BY CASE WHEN ISNULL(T.SerialNumber, 0) > 0 THEN 1 ELSE 0 END ORDER BY T.DenpyoKanriNumber) END AS ListSerialNumber,
        CASE WHEN ISNULL(T.SerialNumber, 0) > 0 THEN T.SerialNumber
             ELSE (SELECT ISNULL(MAX(D.SerialNumber), 0) FROM M_ZaiShiwakeDenpyo AS D WHERE D.JimushoID = @JimushoID AND D.NaibuID = @NaibuID)
                  + ROW_NUMBER() OVER (PARTITION BY CASE WHEN ISNULL(T.SerialNumber, 0) > 0 THEN 1 ELSE 0 END ORDER BY T.InputSortNumber, T.DenpyoKanriNumber) END AS SerialNumber
@@ -3433,7 +3438,7 @@ UPDATE M_ZaiBasicInfo
 EXEC UP_ZaiFw2ZandakaCalc @JimushoID = @JimushoID, @NaibuID = @NaibuID, @TokiCalcStartTsukisu = 1, @TokiCalcEndTsukisu = 13,
      @YokukiCalcStartTsukisu = 1, @YokukiCalcEndTsukisu = 3, @TokiBumonStartTsukisu = 1, @YokukiBumonStartTsukisu = 1,
      @HojinKojinKbn = @HojinKojinKbn, @UpdateUserID = @UpdateUserID;
-SELECT @JimushoID AS JimushoID, @NaibuID AS NaibuID, R.SerialNumber FROM #Restore AS R ORDER BY R.SerialNumber;
+SELECT @JimushoID AS JimushoID, @NaibuID AS NaibuID, R.SerialNumber FROM #Restore AS R WHERE R.ListSerialNumber <> R.SerialNumber OR ISNULL(@UserID, '') <> '' ORDER BY R.SerialNumber;
 DROP TABLE #Restore;
 GO
 
