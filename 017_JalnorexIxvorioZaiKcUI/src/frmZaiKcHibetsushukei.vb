@@ -116,27 +116,9 @@ Public Class frmZaiKcHibetsushukei
         If lines.Count = 0 Then UIUtil.ShowMessage(Me.UserContext, "Zai_Err_OutputNoData")
     End Sub
 
-    ''' <summary>金額の表示(負の数は帳票と同じく △ を付けます)</summary>
-    Private Shared Function Amount(ByVal value As Decimal, ByVal format As String) As String
-        Return value.ToString(format & ";△" & format)
-    End Function
-
     ''' <summary>一覧に列の見出しと行を並べます</summary>
     Private Sub FillSheet(ByVal lines As List(Of Object()))
-        Dim captions As String() = {"日付", "借方", "貸方", "残高"}
-        shtHibetsushukei.MaxRows = 0
-        shtHibetsushukei.MaxColumns = captions.Length
-        For c As Integer = 0 To captions.Length - 1
-            shtHibetsushukei.ColumnHeaders(c).Caption = captions(c)
-            shtHibetsushukei.Columns(c).Width = If(c = 0, 80, 120)
-            If c > 0 Then shtHibetsushukei.Columns(c).AlignHorizontal = GrapeCity.Win.ElTabelle.AlignHorizontal.Right
-        Next
-        shtHibetsushukei.MaxRows = lines.Count
-        For r As Integer = 0 To lines.Count - 1
-            For c As Integer = 0 To captions.Length - 1
-                shtHibetsushukei(c, r).Value = lines(r)(c)
-            Next
-        Next
+        ZaiKcShukeiSheet.Fill(shtHibetsushukei, {"日付", "借方", "貸方", "残高"}, 80, lines)
     End Sub
 
 End Class

@@ -97,28 +97,9 @@ Public Class frmZaiKcKamokubetsuRengetsuShukei
         If lines.Count = 0 Then UIUtil.ShowMessage(Me.UserContext, "Zai_Err_OutputNoData")
     End Sub
 
-    ''' <summary>金額の表示(負の数は帳票と同じく △ を付けます。値のない列は 0)</summary>
-    Private Shared Function Amount(ByVal value As Object, ByVal format As String) As String
-        Dim number As Decimal = If(IsDBNull(value), 0D, CDec(value))
-        Return number.ToString(format & ";△" & format)
-    End Function
-
     ''' <summary>一覧に列の見出しと行を並べます</summary>
     Private Sub FillSheet(ByVal lines As List(Of Object()))
-        Dim captions As String() = {"月", "前月残高", "借方", "貸方", "当月残高"}
-        shtRengetsuShukei.MaxRows = 0
-        shtRengetsuShukei.MaxColumns = captions.Length
-        For c As Integer = 0 To captions.Length - 1
-            shtRengetsuShukei.ColumnHeaders(c).Caption = captions(c)
-            shtRengetsuShukei.Columns(c).Width = If(c = 0, 60, 120)
-            If c > 0 Then shtRengetsuShukei.Columns(c).AlignHorizontal = GrapeCity.Win.ElTabelle.AlignHorizontal.Right
-        Next
-        shtRengetsuShukei.MaxRows = lines.Count
-        For r As Integer = 0 To lines.Count - 1
-            For c As Integer = 0 To captions.Length - 1
-                shtRengetsuShukei(c, r).Value = lines(r)(c)
-            Next
-        Next
+        ZaiKcShukeiSheet.Fill(shtRengetsuShukei, {"月", "前月残高", "借方", "貸方", "当月残高"}, 60, lines)
     End Sub
 
 End Class
