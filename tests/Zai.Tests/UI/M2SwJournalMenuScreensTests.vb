@@ -19,6 +19,7 @@ Public Class M2SwJournalMenuScreensTests
             BMenuJob.Press(shisanhyo, 8)
             Dim view As DataGridView = BMenuJob.GridView(shisanhyo.Controls.Find("shtShisanhyo", True).Single())
             names = Enumerable.Range(0, view.RowCount).Select(Function(r) Convert.ToString(view(2, r).FormattedValue)).ToArray()
+            BMenuJob.Press(shisanhyo, 12)
         End Sub))
         Assert.True(job.Errors.Count = 0 AndAlso job.Messages.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
         Assert.Equal({"資産", "負債", "純資産", "", "売上総利益", "販売費及び一般管理費", "営業損益", "経常損益", "当期純損益"},
