@@ -51,8 +51,7 @@ Public Class BBmHaifuKijunJobTests
                     Db.Exec("INSERT INTO M_ZaiBumonNinzuMenseki (JimushoID, NaibuID, BumonNaibuID, SetteiKbn, Tsuki1) VALUES ('0001', 1, @p0, '1', 1)", Departments(2))
                     ' 02-31 on April: No. 98, 4/12, 支払手数料 on department 981 to 現金, 10,000; 確認 (F10), then 終了 (F12) saves it.
                     job.Run("mnuSwShiwakeInput", Sub(screen)
-                                                     Dim selector = screen.Controls.Find("GetsujiSelector1", True).Single()
-                                                     If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then J02SwJobTests.ClickMonth(screen.Controls.Find("Button1", True).Single())
+                                                     J02SwJobTests.ChooseApril(screen)
                                                      J02SwJobTests.Keyboard(screen, "98~4~12~741~981~111~10000~")
                                                      BMenuJob.Press(screen, 10)
                                                      BMenuJob.Press(screen, 12)

@@ -489,11 +489,16 @@ Public Class J02SwJobTests
 
     ''' <summary>April chosen on the journal screen (unless it is already), then its menu item pressed: the screen it opens.</summary>
     Private Shared Function PressAprilsMenu(journal As Form, item As String) As Form
-        Dim selector = journal.Controls.Find("GetsujiSelector1", True).Single()
-        If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then
-            ClickMonth(journal.Controls.Find("Button1", True).Single())
-        End If
+        ChooseApril(journal)
         Return M2SwJournalScreensTests.PressMenu(journal, item)
+    End Function
+
+    ''' <summary>April clicked on a journal screen's month selector, unless it is chosen (a click on the chosen month lets it go): its button.</summary>
+    Friend Shared Function ChooseApril(screen As Form) As Control
+        Dim april As Control = screen.Controls.Find("Button1", True).Single()
+        Dim selector = screen.Controls.Find("GetsujiSelector1", True).Single()
+        If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then ClickMonth(april)
+        Return april
     End Function
 
     ''' <summary>A left click on a month of the month selector, with the pointer over it (the selector reads the pointer).</summary>

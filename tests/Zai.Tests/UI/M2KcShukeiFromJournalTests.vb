@@ -26,9 +26,8 @@ Public Class M2KcShukeiFromJournalTests
                      "VALUES ('0001', 1, @p0, 0, '0', 1, @p1, @p2, 0, @p3, @p3, 0, @p4, '1', '5', 40, '1', 1, 0, @p3, @p3, 0, 0, '0', '0', 0, '2', @p3, 0, 1)",
                      v.Item1, New Date(2026, 4, v.Item2), v.Item3, v.Item4, v.Item5)
             Next
-            ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "ShiwakeInputStyleKbn", "0"}}, Sub() job.Run("mnuSwShiwakeInput", Sub(journal)
-                Dim selector = journal.Controls.Find("GetsujiSelector1", True).Single()
-                If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then J02SwJobTests.ClickMonth(journal.Controls.Find("Button1", True).Single())
+            ClientSettings.Run(M2SwJournalScreensTests.JournalStyle, Sub() job.Run("mnuSwShiwakeInput", Sub(journal)
+                J02SwJobTests.ChooseApril(journal)
                 For Each screen In {("mnuKcHibetsushukeiItem", "shtHibetsushukei", {"4/12", "4/15"}, {2, 3}), ("mnuKcKamokubetsuRengetsuShukeiItem", "shtRengetsuShukei", {"4月", "5月"}, {1, 3, 4})}
                     Dim shukei As Form = M2SwJournalScreensTests.PressMenu(journal, screen.Item1)
                     If shukei Is Nothing Then Return

@@ -44,7 +44,7 @@ Public Class M2SwFusenWriteTests
                                 End Function)
         Try
             job.Run("mnuSwShiwakeInput", Sub(screen)
-                                             Dim april As Control = ChooseApril(screen)
+                                             Dim april As Control = J02SwJobTests.ChooseApril(screen)
                                              J02SwJobTests.Keyboard(screen, "86~4~15~741~111~8686~")
                                              M2SwJournalScreensTests.PressKey(screen.Controls.Find("uclFusen", True).Single(), Keys.Space)
                                              BMenuJob.Press(screen, 10)
@@ -53,7 +53,7 @@ Public Class M2SwFusenWriteTests
                                              Dim again As Form = job.Open("mnuSwShiwakeInput")
                                              For Each s As String In {"change", "remove"}
                                                  stage = s
-                                                 april = ChooseApril(again)
+                                                 april = J02SwJobTests.ChooseApril(again)
                                                  BMenuJob.Press(again, 11)
                                                  M2SwJournalScreensTests.PressKey(again.Controls.Find("uclFusen", True).Single(), Keys.Space)
                                                  BMenuJob.Press(again, 10)
@@ -76,14 +76,6 @@ Public Class M2SwFusenWriteTests
         Assert.Equal("2 MEMO2", changed)
         Assert.Null(removed)
     End Sub
-
-    ''' <summary>The screen's April button, clicked first unless April is chosen (a click on the chosen month lets it go).</summary>
-    Private Shared Function ChooseApril(screen As Form) As Control
-        Dim button As Control = screen.Controls.Find("Button1", True).Single()
-        Dim selector = screen.Controls.Find("GetsujiSelector1", True).Single()
-        If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then J02SwJobTests.ClickMonth(button)
-        Return button
-    End Function
 
     ''' <summary>The journal's note of voucher No. 86 (colour and text), Nothing when it has none.</summary>
     Private Shared Function Note() As String

@@ -15,7 +15,7 @@ Public Class M2SwKinoSelectTests
         Dim job As New BMenuJob(Function(f) False)
         WithAprilVouchers({New Object() {"M_ZaiInputSettei", "TanitsuDenpyoNumberInputSettei", "0"}},
                           Sub() job.Run("mnuSwShiwakeInput", Sub(journal)
-                                                                 ChooseApril(journal)
+                                                                 J02SwJobTests.ChooseApril(journal)
                                                                  Dim settei As Form = M2SwJournalScreensTests.PressMenu(journal, "mnuInputItemSelectItem")
                                                                  DirectCast(settei.Controls.Find("optTanitsuDenpyoNumberInputSettei1", True).Single(), RadioButton).Checked = True
                                                                  DirectCast(settei.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
@@ -37,7 +37,7 @@ Public Class M2SwKinoSelectTests
         Dim job As New BMenuJob(Function(f) False)
         WithAprilVouchers({New Object() {"M_ZaiBasicInfo", "ShiwakeRowKbn", "0"}},
                           Sub() job.Run("mnuSwShiwakeInput", Sub(journal)
-                                                                 ChooseApril(journal)
+                                                                 J02SwJobTests.ChooseApril(journal)
                                                                  Dim list = DirectCast(journal.Controls.Find("dgdShiwakeDenpyo", True).Single(), MultiRowSheet)
                                                                  Dim view As DataGridView = BMenuJob.GridView(list)
                                                                  Dim first As Integer = Enumerable.Range(0, list.MaxMRows).Single(Function(m) list(m, 4, 0).Text = "1")
@@ -64,17 +64,11 @@ Public Class M2SwKinoSelectTests
         Try
             Db.Exec(insert, 99861, 1, New Date(2026, 4, 10), 1000)
             Db.Exec(insert, 99862, 2, New Date(2026, 4, 11), 2000)
-            ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "ShiwakeInputStyleKbn", "0"}}.Concat(settings).ToArray(), body)
+            ClientSettings.Run(M2SwJournalScreensTests.JournalStyle.Concat(settings).ToArray(), body)
         Finally
             Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (99861, 99862)")
             Db.Exec("DELETE FROM T_FwkExclusion WHERE JimushoID = '0001' AND NaibuID = 1 AND DetailesFuncID = 'ZaiF'")
         End Try
-    End Sub
-
-    ''' <summary>April on the month selector, unless the screen opened on it.</summary>
-    Private Shared Sub ChooseApril(journal As Form)
-        Dim selector As Control = journal.Controls.Find("GetsujiSelector1", True).Single()
-        If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then J02SwJobTests.ClickMonth(journal.Controls.Find("Button1", True).Single())
     End Sub
 
 End Class

@@ -9,9 +9,6 @@ Imports GrapeCity.Win.ElTabelle
 <Collection("Database")>
 Public Class M2SwWrittenSerialNumberTests
 
-    ''' <summary>The journal screen's input style (0 the journal), which it keeps from its last use: each test starts from it.</summary>
-    Private Shared ReadOnly JournalStyle As Object()() = {New Object() {"M_ZaiBasicInfo", "ShiwakeInputStyleKbn", "0"}}
-
     ''' <summary>
     ''' April chosen, three vouchers typed and confirmed (F10): No. 81, 4/10 普通預金 131 to 売上高 511 110,000; No. 82, 4/12
     ''' 仕入高 611 to 現金 111 22,000; No. 83, 4/15 支払手数料 741 to 現金 111 20,000; April clicked (they are written) and
@@ -22,10 +19,8 @@ Public Class M2SwWrittenSerialNumberTests
         Dim amounts As String() = Nothing
         Dim job As New BMenuJob(Function(f) False)
         Try
-            ClientSettings.Run(JournalStyle, Sub() job.Run("mnuSwShiwakeInput", Sub(journal)
-                Dim april = FtScreen.Find(Of Control)(journal, "Button1")
-                Dim selector = FtScreen.Find(Of Control)(journal, "GetsujiSelector1")
-                If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then J02SwJobTests.ClickMonth(april)
+            ClientSettings.Run(M2SwJournalScreensTests.JournalStyle, Sub() job.Run("mnuSwShiwakeInput", Sub(journal)
+                Dim april As Control = J02SwJobTests.ChooseApril(journal)
                 For Each v In {({"81", "10", "131", "511", "110000"}), ({"82", "12", "611", "111", "22000"}), ({"83", "15", "741", "111", "20000"})}
                     For Each typed In {({"txtDenpyoNumber", v(0)}), ({"txtDenpyoDateMonth", "4"}), ({"txtDenpyoDateDay", v(1)}), ({"uclKariKamokuCode", v(2)}), ({"uclKashiKamokuCode", v(3)}), ({"txtKingaku", v(4)})}
                         J02SwJobTests.TypeInto(FtScreen.Find(Of Control)(journal, typed(0)), typed(1))
@@ -66,13 +61,11 @@ Public Class M2SwWrittenSerialNumberTests
         Dim deleting As String = Nothing
         Dim job As New BMenuJob(Function(f) False)
         Try
-            ClientSettings.Run(JournalStyle, Sub() job.Run("mnuSwShiwakeInput", Sub(journal)
+            ClientSettings.Run(M2SwJournalScreensTests.JournalStyle, Sub() job.Run("mnuSwShiwakeInput", Sub(journal)
                 Dim book As Form = M2SwJournalScreensTests.PressMenu(journal, "mnuSwSuitochoInputItem")
-                Dim april = FtScreen.Find(Of Control)(book, "Button1")
-                Dim selector = FtScreen.Find(Of Control)(book, "GetsujiSelector1")
-                If Not CBool(selector.GetType().GetProperty("Button01SelectState").GetValue(selector)) Then J02SwJobTests.ClickMonth(april)
+                Dim april As Control = J02SwJobTests.ChooseApril(book)
                 J02SwJobTests.TypeInto(FtScreen.Find(Of Control)(book, "uclKamokuCode"), "111")
-                selector.Focus()
+                FtScreen.Find(Of Control)(book, "GetsujiSelector1").Focus()
                 Application.DoEvents()
                 For Each v In {({"84", "5", "511", "txtNyukingaku", "5000"}), ({"85", "6", "741", "txtShukkingaku", "3000"})}
                     For Each typed In {({"txtDenpyoNumber", v(0)}), ({"txtDenpyoDateMonth", "4"}), ({"txtDenpyoDateDay", v(1)}), ({"uclAitekataKamokuCode", v(2)}), ({v(3), v(4)})}
