@@ -1053,12 +1053,15 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             // A change of OutputTsuki restarts numbering at 1 for the new month, not at
             // customInfo.StartNumber. Example: StartNumber 5 gives pages 5, 6, 7 for the first
             // month, then 1, 2, ... for the next month.
-            if (tsukiMemory != Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(customInfo.ShohyoHozonchoOutputDs.Tables[0].Rows[headRowNo]["OutputTsuki"]))
+            object outputTsuki = customInfo.ShohyoHozonchoOutputDs.Tables[0].Rows[headRowNo]["OutputTsuki"];
+            // An empty month counts as -1 here, so the first header of one is a month change and its next pages are not.
+            int outputTsukiNo = outputTsuki == System.DBNull.Value ? -1 : Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(outputTsuki);
+            if (tsukiMemory != outputTsukiNo)
             {
                 startNumber = 1;
                 Page.Value = startNumber;
                 pageNo = startNumber;
-                tsukiMemory = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(customInfo.ShohyoHozonchoOutputDs.Tables[0].Rows[headRowNo]["OutputTsuki"]);
+                tsukiMemory = outputTsukiNo;
             }
             else
             {
@@ -1081,9 +1084,9 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             if (Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(customInfo.DetailNumber) == 0)
             {
                 //P無し印刷
-                if ((((Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(customInfo.ShohyoHozonchoOutputDs.Tables[0].Rows[dataRowCount]["OutputTsuki"]) != tsuki)))) {
+                if ((((NullReplace.NInt(customInfo.ShohyoHozonchoOutputDs.Tables[0].Rows[dataRowCount]["OutputTsuki"]) != tsuki)))) {
                     //月が変わった場合
-                    tsuki = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(customInfo.ShohyoHozonchoOutputDs.Tables[0].Rows[dataRowCount]["OutputTsuki"]);
+                    tsuki = NullReplace.NInt(customInfo.ShohyoHozonchoOutputDs.Tables[0].Rows[dataRowCount]["OutputTsuki"]);
                     //カウンタを戻す
                     pageNo = startNumber;
                 }
@@ -1094,18 +1097,18 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             else if (Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(customInfo.DetailNumber) == 1)
             {
                 //P有
-                if (((dataRowCountMonth % 2 == 0) && !(dataRowCountMonth == 0)) || ((Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(customInfo.ShohyoHozonchoOutputDs.Tables[0].Rows[dataRowCount]["OutputTsuki"]) != tsuki)))
+                if (((dataRowCountMonth % 2 == 0) && !(dataRowCountMonth == 0)) || ((NullReplace.NInt(customInfo.ShohyoHozonchoOutputDs.Tables[0].Rows[dataRowCount]["OutputTsuki"]) != tsuki)))
                 {
                     //カウント数が偶数かつ初回でなかったら改ページする
                     //月が変わったときも改ページ
                     Detail.NewPage = NewPage.Before;
                     // dataRowCountMonth is reset here, before the increment at the end of this
                     // method, so the first row of a month counts as 1.
-                    if ((Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(customInfo.ShohyoHozonchoOutputDs.Tables[0].Rows[dataRowCount]["OutputTsuki"]) != tsuki))
+                    if ((NullReplace.NInt(customInfo.ShohyoHozonchoOutputDs.Tables[0].Rows[dataRowCount]["OutputTsuki"]) != tsuki))
                     {
                         //月が変われば月の値を更新する
                         dataRowCountMonth = 0;
-                        tsuki = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(customInfo.ShohyoHozonchoOutputDs.Tables[0].Rows[dataRowCount]["OutputTsuki"]);
+                        tsuki = NullReplace.NInt(customInfo.ShohyoHozonchoOutputDs.Tables[0].Rows[dataRowCount]["OutputTsuki"]);
                         //カウンタを戻す
                         pageNo = startNumber;
                     }
@@ -1120,15 +1123,15 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
             else if (Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(customInfo.DetailNumber) == 2)
             {
                 //P有(３つ記入欄を設けている)
-                if (((dataRowCountMonth % 3 == 0) && !(dataRowCountMonth == 0)) || ((Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(customInfo.ShohyoHozonchoOutputDs.Tables[0].Rows[dataRowCount]["OutputTsuki"]) != tsuki)))
+                if (((dataRowCountMonth % 3 == 0) && !(dataRowCountMonth == 0)) || ((NullReplace.NInt(customInfo.ShohyoHozonchoOutputDs.Tables[0].Rows[dataRowCount]["OutputTsuki"]) != tsuki)))
                 {
                     //カウント数が3の倍数かつ初回でなかったら改ページする
                     //月が変わったときも改ページ
                     Detail.NewPage = NewPage.Before;
-                    if ((Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(customInfo.ShohyoHozonchoOutputDs.Tables[0].Rows[dataRowCount]["OutputTsuki"]) != tsuki))
+                    if ((NullReplace.NInt(customInfo.ShohyoHozonchoOutputDs.Tables[0].Rows[dataRowCount]["OutputTsuki"]) != tsuki))
                     {
                         //月が変われば月の値を更新する
-                        tsuki = Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(customInfo.ShohyoHozonchoOutputDs.Tables[0].Rows[dataRowCount]["OutputTsuki"]);
+                        tsuki = NullReplace.NInt(customInfo.ShohyoHozonchoOutputDs.Tables[0].Rows[dataRowCount]["OutputTsuki"]);
                         //カウンタを戻す
                         dataRowCountMonth = 0;
                         pageNo = startNumber;
