@@ -354,6 +354,7 @@ Public Class frmZaiMsBasicInfoInput
                             e.Cancel = True '一応CLoseもキャンセルしておく
                             treeActiveControl("ShohizeiSettei")
                             CType(CurrentPage, frmZaiMsBasicShohizeiSettei).optKazeiKbn0.Select()
+                            Exit Sub
                         End If
 
                     End If
