@@ -467,11 +467,15 @@ Partial Public Class frmZaiMsCodeTekiyoInput
                 guiKazeiKbnGuide.DeleteGuide()
             End If
             ' A row set to 税外 is reset, and on a forward move the cursor goes to the next row's
-            ' column 0.
+            ' column 0, or to the confirm button after the last row.
             If dgdCodeTekiyo.ActivePosition.Column = 5 AndAlso dgdCodeTekiyo(row, 5, 0).Text.Equals(InputKbnZeiGai) Then
                 SetInPutKbnZeigai(row, col)
                 If GrapeCity.Win.ElTabelle.MoveStatus.NextCell.Equals(e.MoveStatus) Then
-                    e.NewPosition = New MPosition(row + 1, 0, 0)
+                    If row = dgdCodeTekiyo.MaxMRows - 1 Then
+                        btnAffirmation.Focus()
+                    Else
+                        e.NewPosition = New MPosition(row + 1, 0, 0)
+                    End If
                 End If
             End If
         Catch ex As Exception
