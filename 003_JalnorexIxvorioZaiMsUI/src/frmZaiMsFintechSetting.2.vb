@@ -56,22 +56,24 @@ Partial Public Class frmZaiMsFintechSetting
                 ' Returns before both the save and the release, because no lock is held.
                 Return
             End If
-            If fintechData IsNot Nothing Then
-                If fintechData.M_ZaiFintechInfo.Count > 0 Then
-                    ' GetData runs before the gateway call so that the edited values are in
-                    ' fintechData when it is sent.
-                    GetData()
-                    Dim tblgw As New ServiceGateway.ZaiMsFintechSettingBusinessLogicGW()
-                    tblgw.SetData(UserContext, fintechData)
+            Try
+                If fintechData IsNot Nothing Then
+                    If fintechData.M_ZaiFintechInfo.Count > 0 Then
+                        ' GetData runs before the gateway call so that the edited values are in
+                        ' fintechData when it is sent.
+                        GetData()
+                        Dim tblgw As New ServiceGateway.ZaiMsFintechSettingBusinessLogicGW()
+                        tblgw.SetData(UserContext, fintechData)
+                    End If
                 End If
-            End If
-
-            '排他解除処理
-            If Me.hasExclusion = True Then
-                ' The release runs whether or not a save was made, so a screen that loaded no rows
-                ' still frees its lock.
-                ReleaseExclusion()
-            End If
+            Finally
+                '排他解除処理
+                If Me.hasExclusion = True Then
+                    ' The release runs whether or not a save was made, so a screen that loaded no rows
+                    ' still frees its lock.
+                    ReleaseExclusion()
+                End If
+            End Try
 
         Catch ex As Exception
             Framework.UI.UIUtil.ShowErrorMessage("画面終了中の処理で例外が発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
