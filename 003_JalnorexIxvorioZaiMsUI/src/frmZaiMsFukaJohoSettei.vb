@@ -154,7 +154,7 @@ Public Class frmZaiMsFukaJohoSettei
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面クローズ時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Error, False)
         Finally
-            If isExclusion Then
+            If isExclusion AndAlso Not e.Cancel Then
                 Me.ReleaseExclusion()
             End If
         End Try
