@@ -705,7 +705,7 @@ Public Class frmZaiMsHojoIkkatsuInput
             For i = 0 To Me.dgdKanjoKamoku.MaxMRows - 1
                 ' Blank rows are skipped, so the codes are packed to the front of the array
                 ' whatever rows they were typed in.
-                If (Not Me.dgdKanjoKamoku.Item(i, 0, 0).Text.Equals("")) Then
+                If (Not Me.dgdKanjoKamoku.Item(i, 0, 0).Text.Trim().Equals("")) Then
                     arrKanjoKamoku(cib) = zNRNS.NInt(Me.dgdKanjoKamoku.Item(i, 0, 0).Text)
                     cib = cib + 1
                 End If
