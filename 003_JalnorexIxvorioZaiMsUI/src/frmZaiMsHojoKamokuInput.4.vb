@@ -718,7 +718,7 @@ LEAVECELL:
 
                 Else
                     'カーソル移動非閉じ込め設定
-                    For i = 5 To 8
+                    For i = 5 To 9
                         If Me.dgdHojoKamoku(targetMRow, i, 0).Enabled Then
                             isNoSet = True
                             Me.dgdHojoKamoku.ActivePosition = New GrapeCity.Win.ElTabelle.MPosition(targetMRow, i, 0)
