@@ -404,8 +404,10 @@ Partial Public Class frmZaiMsHojoKamokuInput
                 For intRowNoLp = 0 To rngDelete.Length - 1
 
                     For intColNoLp = rngDelete(intRowNoLp).TopLeftPosition.MRow To rngDelete(intRowNoLp).BottomRightPosition.MRow
-                        intDeleteRow(intDeleteLp) = intColNoLp
-                        intDeleteLp = intDeleteLp + 1
+                        If Array.IndexOf(intDeleteRow, intColNoLp, 0, intDeleteLp) < 0 Then
+                            intDeleteRow(intDeleteLp) = intColNoLp
+                            intDeleteLp = intDeleteLp + 1
+                        End If
                     Next
                 Next
 
