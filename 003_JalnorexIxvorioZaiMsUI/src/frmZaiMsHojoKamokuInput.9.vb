@@ -628,9 +628,9 @@ Partial Public Class frmZaiMsHojoKamokuInput
         Else
             ' 補助が有りの場合は入力がある時、確定とする
             For hojoCodeRow As Integer = 1 To dgdHojoKamoku.MaxMRows - 1
-                ' The active row is read through ActiveCell so text still being edited counts. Row
+                ' The active code cell is read through ActiveCell so text still being edited counts. Row
                 ' 0 is never checked.
-                If hojoCodeRow = dgdHojoKamoku.ActivePosition.MRow Then
+                If hojoCodeRow = dgdHojoKamoku.ActivePosition.MRow AndAlso dgdHojoKamoku.ActivePosition.Column = ColumnIndexHojoCode Then
                     hojoCode = dgdHojoKamoku.ActiveCell.Text
                 Else
                     hojoCode = dgdHojoKamoku(hojoCodeRow, ColumnIndexHojoCode, 0).Text
