@@ -343,6 +343,12 @@ Public Class frmZaiMsKakuchoHojoOutput
                 Return 'チェックエラーのため処理中止
             End If
 
+            If Me.cboSelectChohyoID.SelectedItem Is Nothing Then
+                MessageBox.Show("調書指定を選択してください。", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Me.cboSelectChohyoID.Focus()
+                Return 'チェックエラーのため処理中止
+            End If
+
             Dim inData As New ZaiMsKakuchoHojoXlsInputData
             ' The statement division is always ChohyoKbnKus. Only the statement ID comes from the
             ' combo.
