@@ -121,6 +121,14 @@ Public Class frmZaiMsKakuninMarkInput
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("確認マーク登録・訂正画面のLoad処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            ' Without the marks there is nothing to save, so the lock is released and the screen
+            ' closes without going through the save in Closing.
+            If hasExclusion Then
+                hasExclusion = False
+                ReleaseExclusion()
+            End If
+            hasErrorExclusion = True
+            CloseMe()
         End Try
 
     End Sub
@@ -138,7 +146,8 @@ Public Class frmZaiMsKakuninMarkInput
         Dim mark As ServiceGateway.ZaiMsKakuninMarkInputBusinessLogicGW
 
         Try
-            ' The lock was never taken on this path, so nothing is saved or released.
+            ' The lock was never taken, or was already released, on this path, so nothing is saved
+            ' or released.
             If hasErrorExclusion Then
                 Exit Sub
             End If
@@ -172,11 +181,17 @@ Public Class frmZaiMsKakuninMarkInput
 
             ' The lock is released only after the save and the update flag.
             If hasExclusion Then
+                hasExclusion = False
                 ReleaseExclusion()
             End If
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("確認マーク登録・訂正画面のClosing処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            ' The close still goes ahead, so a lock this screen still holds is released here.
+            If hasExclusion AndAlso Not e.Cancel Then
+                hasExclusion = False
+                ReleaseExclusion()
+            End If
         Finally
             mark = Nothing
         End Try
