@@ -1150,8 +1150,8 @@ Public Class frmZaiMsKamokuSettei
         If allKbn Then
             ' 一括削除の場合
             SetBackColorKanjoKamokuList(False)
-            ' This replaces the view's filter for the rest of the dialog and drops the ShiyoKbn
-            ' condition. SetUchiwakekamokuList sets its own filter only on its first call.
+            ' The view's filter drops the ShiyoKbn condition while deleting and is restored
+            ' afterwards. SetUchiwakekamokuList sets its own filter only on its first call.
             UchiwakekamokuListView.RowFilter = String.Format("ChohyoKbn = '{0}' AND ChohyoID = {1}", MyDataHolder.ChohyoKbn, MyDataHolder.ChohyoID)
 
             ' Walks from the last index down so that removing a row, which shrinks the filtered
@@ -1160,6 +1160,7 @@ Public Class frmZaiMsKamokuSettei
                 Dim cZaiFukaInfoKamokuSettei As Zai.Ms.Data.CZaiFukaInfoKamokuSetteiData.C_ZaiFukaInfoKamokuSetteiRow = CType(UchiwakekamokuListView.Item(i).Row, Zai.Ms.Data.CZaiFukaInfoKamokuSetteiData.C_ZaiFukaInfoKamokuSetteiRow)
                 MyDataHolder.ZaiFukaInfoKamokuSettei.C_ZaiFukaInfoKamokuSettei.RemoveC_ZaiFukaInfoKamokuSetteiRow(cZaiFukaInfoKamokuSettei)
             Next
+            UchiwakekamokuListView.RowFilter = String.Format("ChohyoID = {0} AND ShiyoKbn = '1'", MyDataHolder.ChohyoID)
         Else
             If Not deleteRow Is Nothing Then
                 ' 単一削除科目が含まれている場合
