@@ -1875,7 +1875,7 @@ Partial Public Class frmZaiMsKanjoKamokuGenponInput
                     shtKanjoKamoku(KanjoKamokuColumn.KazeiKbn, i).Text = String.Empty
                     ' A taxation class that fails on load is blanked rather than reported, and
                     ' isNoSet keeps this from counting as a user change.
-                    CallShohizeiKbnDefaultSettei(i, shtKanjoKamoku(KanjoKamokuColumn.KazeiKbn, i).Text)
+                    outputData = CallShohizeiKbnDefaultSettei(i, shtKanjoKamoku(KanjoKamokuColumn.KazeiKbn, i).Text)
                 End If
                 SetShohizeiKbnDefaultSettei(i, outputData, shtKanjoKamoku(KanjoKamokuColumn.KazeiKbn, i).Text, False)
             Next
