@@ -367,6 +367,10 @@ Partial Public Class frmZaiMsKanjoKamokuInput
                             kamokuTaikeiNaibuID,
                             kindexArr(0).KamokuNaibuID)
 
+                If genponRow Is Nothing Then
+                    Continue For
+                End If
+
                 ' The flags are restored to their original values. A ticked row whose original is
                 ' "0" is cleared, but only if CheckKamokuShiyoUmu returns empty. An unticked row
                 ' whose original is "1" is ticked. Any other row is left as it is.
