@@ -65,7 +65,7 @@ Partial Public Class frmZaiMsKanjoKamokuInput
                 '課税区分が削除されていた場合
                 If outputData.Code = 1 Then
                     shtKanjoKamoku(8, row).Text = String.Empty
-                    CallShohizeiKbnDefaultSettei(row, shtKanjoKamoku(8, row).Text)
+                    outputData = CallShohizeiKbnDefaultSettei(row, shtKanjoKamoku(8, row).Text)
                 End If
 
                 'Ver2返り値を設定
