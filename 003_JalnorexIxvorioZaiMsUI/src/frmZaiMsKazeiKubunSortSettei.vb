@@ -151,18 +151,20 @@ Public Class frmZaiMsKazeiKubunSortSettei
     Private Sub frmZaiMsKazeiKubunSortSettei_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
 
         Try
-            '画面データが変更されていれば,更新処理を行う
-            If isChanged OrElse isShowChanged Then
-                ' Saving comes before the lock is released, so the write happens while the master
-                ' record is still held.
-                SaveScreenData()
-            End If
-
-            '排他済みフラグが,立っていたら,共通排他を解放する
-            If isExclusion Then
-                ReleaseExclusion()
-                isExclusion = False
-            End If
+            Try
+                '画面データが変更されていれば,更新処理を行う
+                If isChanged OrElse isShowChanged Then
+                    ' Saving comes before the lock is released, so the write happens while the master
+                    ' record is still held.
+                    SaveScreenData()
+                End If
+            Finally
+                '排他済みフラグが,立っていたら,共通排他を解放する
+                If isExclusion Then
+                    ReleaseExclusion()
+                    isExclusion = False
+                End If
+            End Try
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("消費税課税区分ガイド表示設定画面を閉じる時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Error, False)
@@ -523,7 +525,7 @@ Public Class frmZaiMsKazeiKubunSortSettei
 
             ' Runs only after data has gone to the service.
             If ZaiFwUIUtil.IsMultiUserEnable Then
-                If resultData.ZaiBasicInfo IsNot Nothing Then
+                If updateData.ZaiBasicInfo IsNot Nothing Then
                     Dim fwkcmlgc As New Fw.UI.ServiceGateway.ZaiFwCommonLogicGW
                     fwkcmlgc.SetMasterUpdate(UserContext, ZaiFwConst.UpdateMaster.ZaiBasicInfo, String.Empty, String.Empty, Nothing, Nothing)
                 End If
