@@ -221,14 +221,18 @@ Partial Public Class frmZaiMsKeyTekiyoInput
             With shtTekiyoKeyMeisai.ActivePosition
                 ' This uses the position the cursor is leaving. When column 5 holds 税外,
                 ' SetInPutKbnZeigai runs, and Enter sends the cursor to column 0 of the next
-                ' row.
+                ' row, or to the confirm button on the last row.
                 If .Column = 5 AndAlso shtTekiyoKeyMeisai(5, rowIndex).Text.Equals(InputKbnZeiGai) Then
 
                     ' 消費税区分を税外にする
                     Call Me.SetInPutKbnZeigai(rowIndex, colIndex)
 
                     If GrapeCity.Win.ElTabelle.MoveStatus.Enter.Equals(e.MoveStatus) Then
-                        e.NewPosition = New GrapeCity.Win.ElTabelle.Position(0, rowIndex + 1)
+                        If rowIndex = Me.shtTekiyoKeyMeisai.MaxRows - 1 Then
+                            Me.btnAffirmation.Focus()
+                        Else
+                            e.NewPosition = New GrapeCity.Win.ElTabelle.Position(0, rowIndex + 1)
+                        End If
                     End If
 
                 End If
