@@ -380,6 +380,10 @@ Partial Public Class frmZaiMsKeyTekiyoInput
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("F7KeyDown処理でエラーが発生しました。", ex)
+            shtTekiyoKey.Redraw = True
+            shtTekiyoKey.EditType = EditType.Text
+            shtTekiyoKeyMeisai.Redraw = True
+            shtTekiyoKeyMeisai.EditType = EditType.Text
         End Try
 
     End Sub
