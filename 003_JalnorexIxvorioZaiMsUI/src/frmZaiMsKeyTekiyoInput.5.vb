@@ -130,7 +130,7 @@ Partial Public Class frmZaiMsKeyTekiyoInput
                     ' overlapping or unordered blocks are still deleted bottom-up.
                     For i As Integer = allRange.Length - 1 To 0 Step -1
                         For j As Integer = allRange(i).RowCount - 1 To 0 Step -1
-                            selectedRowIndex.Add(allRange(i).TopRow + j)
+                            If Not selectedRowIndex.Contains(allRange(i).TopRow + j) Then selectedRowIndex.Add(allRange(i).TopRow + j)
                         Next
                     Next
                     'インデックスを昇順にソートし、明細表の下の行から処理する
@@ -313,7 +313,7 @@ Partial Public Class frmZaiMsKeyTekiyoInput
                 shtTekiyoKeyMeisai(3, shtTekiyoKeyMeisai.ActivePosition.Row).Enabled = True
                 shtTekiyoKeyMeisai(4, shtTekiyoKeyMeisai.ActivePosition.Row).Enabled = True
                 shtTekiyoKeyMeisai(5, shtTekiyoKeyMeisai.ActivePosition.Row).Enabled = True
-                shtTekiyoKeyMeisai(6, shtTekiyoKeyMeisai.ActivePosition.Row).Enabled = True
+                shtTekiyoKeyMeisai(6, shtTekiyoKeyMeisai.ActivePosition.Row).Enabled = If(isShokiGrayOut, False, True)
 
                 RowAddInsert(shtTekiyoKeyMeisai.MaxRows - 1)
 
