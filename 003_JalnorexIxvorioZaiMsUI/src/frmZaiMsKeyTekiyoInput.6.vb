@@ -89,7 +89,7 @@ Partial Public Class frmZaiMsKeyTekiyoInput
 
 				End If
 
-			ElseIf shtTekiyoKeyMeisai.Focus.Equals(True) Then
+			ElseIf shtTekiyoKeyMeisai.Focused.Equals(True) Then
 
 				Dim ans As DialogResult
 
@@ -241,6 +241,7 @@ Partial Public Class frmZaiMsKeyTekiyoInput
 			For i As Integer = 0 To shtTekiyoKeyMeisai.MaxRows - 1
 				RowAddInsert(i)
 			Next
+			shtTekiyoKeyMeisai.Redraw = True
 			Return
 		End If
 
@@ -338,7 +339,7 @@ Partial Public Class frmZaiMsKeyTekiyoInput
 				' After the loop, row equals the number of loaded lines. Rows from there to 19 get
 				' the blank-line settings, and when more than 19 lines were loaded this is
 				' skipped.
-				If row < 19 Then
+				If row <= 19 Then
 
 					For r As Integer = row To 19
 
