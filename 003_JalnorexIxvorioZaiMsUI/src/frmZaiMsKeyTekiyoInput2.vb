@@ -235,7 +235,7 @@ Partial Public Class frmZaiMsKeyTekiyoInput
                     ElseIf e.Shift Then
                         shtTekiyoKeyMeisai.KeyAction(KeyAction.MovePrevToTabNext)
                     Else
-                        shtTekiyoKeyMeisai.KeyAction(KeyAction.MoveLeft)
+                        shtTekiyoKeyMeisai.ActivePosition = New Position(iActiveColumn, iActiveRow + 1)
                     End If
 
                 Else
