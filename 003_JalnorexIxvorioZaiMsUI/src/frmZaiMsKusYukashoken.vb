@@ -197,6 +197,7 @@ Partial Public Class frmZaiMsKusYukashoken
         shtYukashoken.MaxRows = baseForm.HojoKamokuRow.Length
         For row As Integer = 1 To shtYukashoken.MaxRows - 1
             shtYukashoken.Copy(New GrapeCity.Win.ElTabelle.Range(0, 0, shtYukashoken.MaxColumns - 1, 0), New GrapeCity.Win.ElTabelle.Position(0, row), GrapeCity.Win.ElTabelle.DataTransferMode.Value)
+            shtYukashoken.Item(SheetColumn.Kubun, row).Editor = shtYukashoken.Item(SheetColumn.Kubun, 0).Editor
         Next
         Dim idx As Integer = 0
         ' 行設定（データ数分繰り返し）
