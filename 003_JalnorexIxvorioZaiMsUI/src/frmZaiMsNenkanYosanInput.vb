@@ -390,6 +390,7 @@ Partial Public Class frmZaiMsNenkanYosanInput
             End If
             isSetFlg = False
         Catch ex As Exception
+            isSetFlg = False
             UIUtil.ShowErrorMessage("予算シートの値を変更した場合の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
         End Try
     End Sub
