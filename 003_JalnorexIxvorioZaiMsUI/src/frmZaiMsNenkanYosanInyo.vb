@@ -641,6 +641,7 @@ Public Class frmZaiMsNenkanYosanInyo
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub shtYosan_ValueChanged(ByVal sender As Object, ByVal e As GrapeCity.Win.ElTabelle.ValueChangedEventArgs) Handles shtYosan.ValueChanged
+        Dim ownsRedraw As Boolean = False
         Try
             Dim selectRange() As Range
             Dim selectRow As Integer
@@ -657,6 +658,7 @@ Public Class frmZaiMsNenkanYosanInyo
             ' ValueChanged events they raise do nothing. Callers that set cells in bulk turn
             ' Redraw off for the same reason.
             If shtYosan.Redraw = True Then
+                ownsRedraw = True
                 'シートの選択部分を上から下へ取得していって処理
                 For BlocksIndex = 0 To selectRange.Length - 1
                     For rowIndex = 0 To selectRange(BlocksIndex).RowCount - 1
@@ -732,6 +734,9 @@ Public Class frmZaiMsNenkanYosanInyo
                 shtYosan.Redraw = True
             End If
         Catch ex As Exception
+            If ownsRedraw Then
+                shtYosan.Redraw = True
+            End If
             Framework.UI.UIUtil.ShowErrorMessage("予算シートの値を変更した場合の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Error, False)
         End Try
     End Sub
