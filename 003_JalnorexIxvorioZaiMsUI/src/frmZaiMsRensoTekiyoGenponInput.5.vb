@@ -440,6 +440,7 @@ Partial Public Class frmZaiMsRensoTekiyoGenponInput
                 Me.dgdRensoTekiyo.Redraw = False
                 ' Setting the row count to 0 and reinitialising drops every row. The sheet is then
                 ' rebuilt with the minimum row count.
+                rowNumber.Clear()
                 Me.dgdRensoTekiyo.MaxMRows = 0
                 Me.dgdRensoTekiyo.Controller.InitSheet()
                 '最小行数追加
