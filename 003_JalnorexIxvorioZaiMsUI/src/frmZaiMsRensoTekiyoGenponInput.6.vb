@@ -338,7 +338,7 @@ Partial Public Class frmZaiMsRensoTekiyoGenponInput
 
             ' 画面クリア
             ' 全項目クリア
-            dgdRensoTekiyo.Clear(New MRange(0, 0, 0, dgdRensoTekiyo.MaxMRows - 1, 5))
+            dgdRensoTekiyo.Clear(New MRange(0, 0, 0, dgdRensoTekiyo.MaxMRows - 1, 6))
 
             ' After the loop this holds only the indices of stored rows, 0 to rows.Length - 1.
             ' Padding rows are not added.
