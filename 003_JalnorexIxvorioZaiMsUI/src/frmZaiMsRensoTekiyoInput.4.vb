@@ -698,10 +698,12 @@ Partial Public Class frmZaiMsRensoTekiyoInput
                         If intRow = dgdRensoTekiyo.MaxMRows - 1 Then
                             btnAffirmation.Focus()
                         Else
+                            Me.isNoLeaveCell = True
                             'アクティブセルを更新
                             dgdRensoTekiyo.ActivePosition =
                                 New MPosition(intRow + 1,
                                               0, 0)
+                            Me.isNoLeaveCell = False
                         End If
                     End If
 
