@@ -318,10 +318,13 @@ Public Class frmZaiMsShiwakeJishoList
             If isExclusionError Then Return
             ' Pending deletions are written before the lock is released, so they are saved while
             ' the lock is still held.
-            WriteDB()
-            If Me.hasExclusion Then
-                Me.ReleaseExclusion()
-            End If
+            Try
+                WriteDB()
+            Finally
+                If Me.hasExclusion Then
+                    Me.ReleaseExclusion()
+                End If
+            End Try
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面終了時に例外が発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
         End Try
