@@ -132,6 +132,7 @@ Partial Public Class frmZaiMsShiwakeJishoZaimu2Input
                 isMeisaiModified = True
             End If
         Catch ex As Exception
+            dgdShiwakeJishoMeisai.Redraw = True
             UIUtil.ShowErrorMessage("F5:削除が押下された時に例外が発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
         End Try
     End Sub
