@@ -343,7 +343,7 @@ Partial Public Class frmZaiMsShiwakeJishoZaimu2Input
         ReturnResultData = ActGW.GetData(UserContext, JishoID)
 
         '有効日付
-        ValidDate = ZaiFwUIUtil.GetZeiritsuValidDate(UserContext, ZaiFwConst.KiKbn.Zaimu)
+        ValidDate = ZaiFwUIUtil.GetZeiritsuValidDate(UserContext, ZaiFwConst.KiKbn.Zaimu2)
 
         '仕訳自動生成設定の取得（共通処理なので他のトランザクション入力の通常入力・登録処理に反映必須）20170830
         GetShiwakeJishoSeikyuKbnData()
