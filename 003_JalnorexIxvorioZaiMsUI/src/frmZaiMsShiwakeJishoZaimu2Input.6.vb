@@ -473,6 +473,8 @@ Partial Public Class frmZaiMsShiwakeJishoZaimu2Input
                 Me.txtKingaku.Select()
 
                 Me.isForwardTabMove = False
+
+                Exit Sub
             Else
                 Me.isForwardTabMove = True
             End If
