@@ -510,8 +510,9 @@ Partial Public Class frmZaiMsShiwakeJishoZaimu2Input
 
                     '消費税額計算
                     If Me.txtShohizeigaku.CalculateValue <> 0 Then
-                        If Me.txtShohizeigaku.ViewOnly OrElse
+                        If Not Me.txtShohizeigaku.ViewOnly AndAlso
                            Me.txtShohizeigaku.IsOverWrite Then
+                            Me.isForwardTabMove = True
                             Exit Sub
                         End If
                     End If
