@@ -1015,12 +1015,12 @@ Public Class frmZaiMsShiwakeListZaimu2
             newTannitsuRow.NKakuninMarkNaibuID = searchKekkaRow.NKakuninMarkNaibuID
             newTannitsuRow.NKakuninMarkName = searchKekkaRow.NKakuninMarkName
 
-            newTannitsuRow.NKariHasseigaku = newTannitsuRow.NKariHasseigaku
-            newTannitsuRow.NKariKariUkeShohizei = newTannitsuRow.NKariKariUkeShohizei
-            newTannitsuRow.NKariKariBaraiShohizei = newTannitsuRow.NKariKariBaraiShohizei
-            newTannitsuRow.NKashiHasseigaku = newTannitsuRow.NKashiHasseigaku
-            newTannitsuRow.NKashiKariUkeShohizei = newTannitsuRow.NKashiKariUkeShohizei
-            newTannitsuRow.NKashiKariBaraiShohizei = newTannitsuRow.NKashiKariBaraiShohizei
+            newTannitsuRow.NKariHasseigaku = searchKekkaRow.NKariHasseigaku
+            newTannitsuRow.NKariKariUkeShohizei = searchKekkaRow.NKariKariUkeShohizei
+            newTannitsuRow.NKariKariBaraiShohizei = searchKekkaRow.NKariKariBaraiShohizei
+            newTannitsuRow.NKashiHasseigaku = searchKekkaRow.NKashiHasseigaku
+            newTannitsuRow.NKashiKariUkeShohizei = searchKekkaRow.NKashiKariUkeShohizei
+            newTannitsuRow.NKashiKariBaraiShohizei = searchKekkaRow.NKashiKariBaraiShohizei
             newTannitsuRow.NTokureiName = searchKekkaRow.NTokureiName
             newTannitsuRow.NIsZeigakuOverWrite = searchKekkaRow.NIsZeigakuOverWrite
             newTannitsuRow.NIsZeigakuDenpyoOmit = searchKekkaRow.NIsZeigakuDenpyoOmit
