@@ -226,8 +226,10 @@ Public Class frmZaiMsTekiyoGenponInput
                 Dim m_ZaiMsTekiyoGenponInputLogicGW As New ZaiMsTekiyoGenponInputBusinessLogicGW()
                 ' The ID is set again from item 0 before saving, so the save always targets the
                 ' chart of accounts this screen was opened for.
+                e.Cancel = True
                 ResultData.KamokuTaikeiNaibuID = CInt(MyDataHolder.GeneralData(0))
                 m_ZaiMsTekiyoGenponInputLogicGW.SetData(Me.UserContext, ResultData)
+                e.Cancel = False
                 m_ZaiMsTekiyoGenponInputLogicGW = Nothing
 
             End If
