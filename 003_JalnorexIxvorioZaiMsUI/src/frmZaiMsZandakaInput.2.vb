@@ -35,7 +35,7 @@ Partial Public Class frmZaiMsZandakaInput
 
             Dim rowColor As Color
             ' 前の行の線を消す
-            If _beforeTangetsuRowIndex <> -1 AndAlso _beforeTangetsuRowIndex <= Me.shtKamokuZandakaTsuki.MaxRows AndAlso Not isGokeiOutput Then
+            If _beforeTangetsuRowIndex <> -1 AndAlso _beforeTangetsuRowIndex < Me.shtKamokuZandakaTsuki.MaxRows AndAlso Not isGokeiOutput Then
                ' Columns 0 to 4 are outlined here. The sheet row index is also used directly as
                ' an index into C_ZaiKamokuZandaka, so sheet rows and data rows must stay in the
                ' same order.
@@ -95,7 +95,7 @@ Partial Public Class frmZaiMsZandakaInput
 
             Dim rowColor As Color
             ' 前の行の線を消す
-            If _beforeRengetsuRowIndex <> -1 AndAlso _beforeRengetsuRowIndex <= Me.shtKamokuZandakaRengetsu.MaxRows AndAlso Not isGokeiOutput Then
+            If _beforeRengetsuRowIndex <> -1 AndAlso _beforeRengetsuRowIndex < Me.shtKamokuZandakaRengetsu.MaxRows AndAlso Not isGokeiOutput Then
                ' The old index is cleared before the new one is stored at 107, for the same
                ' reason as in the monthly sheet.
                Me.shtKamokuZandakaRengetsu.SetBorder( _
