@@ -536,6 +536,7 @@ Partial Public Class frmZaiMsZandakaInput
             isExecuting = False
 
         Catch ex As Exception
+            shtKamokuZandakaTsuki.Redraw = True
             UIUtil.ShowErrorMessage("月別シートのセルデータ変更処理で例外が発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
             isExecuting = False
         End Try
