@@ -121,6 +121,7 @@ Public Class frmZaiMsZandakaOutput
             End If
             MyBase.GetReportList(reportCode)
         Catch ex As Exception
+            UIUtil.ShowErrorMessage("残高一覧表出力画面：Load処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
         End Try
     End Sub
 
