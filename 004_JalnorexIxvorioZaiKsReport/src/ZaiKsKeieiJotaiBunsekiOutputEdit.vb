@@ -239,7 +239,7 @@ Public Class ZaiKsKeieiJotaiBunsekiOutputEdit : Inherits ZaiFwEditBase
         engExcel.ForeColorSetting("H5:J6", ColorTitleFont)
         engExcel.ForeColorSetting("H7:I7", ColorTitleFont)
         engExcel.ForeColorSetting("B9:K10", ColorTitleFont)
-        engExcel.ForeColorSetting("S5:T6", ColorTitleFont)
+        engExcel.ForeColorSetting("S5:U6", ColorTitleFont)
         engExcel.ForeColorSetting("S7:T7", ColorTitleFont)
         engExcel.ForeColorSetting("N9:V10", ColorTitleFont)
         engExcel.ForeColorSetting("Z5:AB6", ColorTitleFont)
@@ -891,7 +891,7 @@ Public Class ZaiKsKeieiJotaiBunsekiOutputEdit : Inherits ZaiFwEditBase
         Dim engExcel = DirectCast(report, EngineExcel)
         engExcel.ForeColorSetting("D1:F2", ColorHederTitle)
         engExcel.LineSetting("D2:F2", Framework.Data.FwkConst.LinePosition.xlBottom, Framework.Data.FwkConst.xlLineStyle.xlContinuous, ColorBorder)
-        engExcel.LineSetting("D3:E3", Framework.Data.FwkConst.LinePosition.xlTop, Framework.Data.FwkConst.xlLineStyle.xlContinuous, ColorBorder)
+        engExcel.LineSetting("D3:F3", Framework.Data.FwkConst.LinePosition.xlTop, Framework.Data.FwkConst.xlLineStyle.xlContinuous, ColorBorder)
 
         engExcel.ForeColorSetting("E5:I5", ColorTitleFont)
         engExcel.ForeColorSetting("E6:G7", ColorTitleFont)
@@ -963,9 +963,9 @@ Public Class ZaiKsKeieiJotaiBunsekiOutputEdit : Inherits ZaiFwEditBase
             ' sheets.
             xls.Cell("G" & RowNo).Value = "=IF(OR(E" & RowNo & "=""" & """,F" & RowNo & "=""" & """),""" & """,F" & RowNo & "-E" & RowNo & ")"
             xls.Cell("H" & RowNo).Value = "=IF(OR(E" & RowNo & "=""" & """,F" & RowNo & "=""" & """),""" & """,IF(AND(E" & RowNo & "=0,F" & RowNo & "=0),0%,IF(ISERROR((F" & RowNo & "-E" & RowNo & ")/ABS(E" & RowNo & ")),""" & """,(F" & RowNo & "-E" & RowNo & ")/ABS(E" & RowNo & "))))"
-            ' On this sheet the thresholds are in H5 and H6, one row higher than K6/K7 on the
+            ' On this sheet the thresholds are in H6 and H7, the same rows as K6/K7 on the
             ' detail sheets. These references must follow the header block if it moves.
-            xls.Cell("I" & RowNo).Value = "=IF(H" & RowNo & "=""" & """,""" & """,IF(H" & RowNo & ">=H$5,""↑"",IF(H" & RowNo & "<=H$6*-1,""↓"","""")))"
+            xls.Cell("I" & RowNo).Value = "=IF(H" & RowNo & "=""" & """,""" & """,IF(H" & RowNo & ">=H$6,""↑"",IF(H" & RowNo & "<=H$7*-1,""↓"","""")))"
 
             engExcel.LineSetting("B" & RowNo, Framework.Data.FwkConst.LinePosition.xlLeft, Framework.Data.FwkConst.xlLineStyle.xlColor_, ColorBorder)
             engExcel.LineSetting("E" & RowNo, Framework.Data.FwkConst.LinePosition.xlLeft, Framework.Data.FwkConst.xlLineStyle.xlDot, ColorBorder) '区切
