@@ -8,6 +8,7 @@ Public Class ZaiKsKessanshoChukiOutputEditSub
 
     Private m_CustomInfo As ZaiKsKessanshoResultData
     Private m_DaiKomokuName As String
+    Private m_KomokuLineX1 As Single
 
     Public Sub New()
 
@@ -22,6 +23,7 @@ Public Class ZaiKsKessanshoChukiOutputEditSub
                                               ByVal e As System.EventArgs) Handles MyBase.ReportStart
         Try
             m_CustomInfo = CType(Me.OutputInfo.Customize, ZaiKsKessanshoResultData)
+            m_KomokuLineX1 = Me.KomokuLine.X1
 
             '会計事務所名称行(グループフッダー１)を改ページ（ページフッダー前）に表示
             '会計事務所名称出力区分と会計事務所名称が空白の場合、会計事務所名称行を非表示
@@ -100,7 +102,7 @@ Public Class ZaiKsKessanshoChukiOutputEditSub
 
             ' Moves only the line's start to the right, so the underline begins after the heading
             ' text while its right end stays fixed.
-            Me.KomokuLine.X1 += slen
+            Me.KomokuLine.X1 = m_KomokuLineX1 + slen
 
         Catch ex As Exception
             'シートへの描画を中止します
@@ -112,7 +114,7 @@ Public Class ZaiKsKessanshoChukiOutputEditSub
         Try
             m_DaiKomokuName = NStr(Me.Fields("DaiKomokuName").Value)
 
-            Dim r As New System.Windows.Forms.RichTextBox()
+            Using r As New System.Windows.Forms.RichTextBox()
             r.Rtf = NStr(Me.Fields("ChukiNaiyo").Value)
 
             Dim i As Integer
@@ -183,7 +185,7 @@ Public Class ZaiKsKessanshoChukiOutputEditSub
 
             Me.Chuki.Rtf = r.Rtf
 
-            r.Dispose()
+            End Using
 
         Catch ex As Exception
             'シートへの描画を中止します
