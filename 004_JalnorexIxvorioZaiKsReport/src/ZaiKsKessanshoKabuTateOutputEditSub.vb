@@ -40,6 +40,18 @@ Public Class ZaiKsKessanshoKabuTateOutputEditSub
     Private m_LineR As String
     Private m_GyoKamokuMeisyou As String
     Private m_Kingaku As String
+    ''' <summary>長項目2行表示前の既定配置</summary>
+    Private m_Name5SHeight As Single
+    Private m_Name6SHeight As Single
+    Private m_KingakuLHeight As Single
+    Private m_KingakuCHeight As Single
+    Private m_KingakuRHeight As Single
+    Private m_LineL1Y As Single
+    Private m_LineC1Y As Single
+    Private m_LineR1Y As Single
+    Private m_LineL2Y As Single
+    Private m_LineC2Y As Single
+    Private m_LineR2Y As Single
 
     ''' <summary>ページヘッダ行数</summary>
     Private Const MainReportPageHeaderHeight As Single = 0.197
@@ -140,6 +152,19 @@ Public Class ZaiKsKessanshoKabuTateOutputEditSub
 
             ' 行間設定
             Me.SetSectionHeightAndArrangement(Me.Detail, lineSpacing)
+
+            ' 長項目2行表示前の配置を保持
+            Me.m_Name5SHeight = Me.LineItemName5S.Height
+            Me.m_Name6SHeight = Me.LineItemName6S.Height
+            Me.m_KingakuLHeight = Me.KingakuL.Height
+            Me.m_KingakuCHeight = Me.KingakuC.Height
+            Me.m_KingakuRHeight = Me.KingakuR.Height
+            Me.m_LineL1Y = Me.LineL1.Y1
+            Me.m_LineC1Y = Me.LineC1.Y1
+            Me.m_LineR1Y = Me.LineR1.Y1
+            Me.m_LineL2Y = Me.LineL2.Y1
+            Me.m_LineC2Y = Me.LineC2.Y1
+            Me.m_LineR2Y = Me.LineR2.Y1
 
             ' 合計行、中点行の高さ
             If lineSpacing = GyoKanLv4 Then
@@ -505,6 +530,25 @@ Public Class ZaiKsKessanshoKabuTateOutputEditSub
                 Me.LineR2.Visible = False
             End If
 
+            ' 長項目2行表示の配置を既定に戻す
+            Me.LineItemName5S.Height = Me.m_Name5SHeight
+            Me.LineItemName6S.Height = Me.m_Name6SHeight
+            Me.KingakuL.Height = Me.m_KingakuLHeight
+            Me.KingakuC.Height = Me.m_KingakuCHeight
+            Me.KingakuR.Height = Me.m_KingakuRHeight
+            Me.LineL1.Y1 = Me.m_LineL1Y
+            Me.LineL1.Y2 = Me.m_LineL1Y
+            Me.LineC1.Y1 = Me.m_LineC1Y
+            Me.LineC1.Y2 = Me.m_LineC1Y
+            Me.LineR1.Y1 = Me.m_LineR1Y
+            Me.LineR1.Y2 = Me.m_LineR1Y
+            Me.LineL2.Y1 = Me.m_LineL2Y
+            Me.LineL2.Y2 = Me.m_LineL2Y
+            Me.LineC2.Y1 = Me.m_LineC2Y
+            Me.LineC2.Y2 = Me.m_LineC2Y
+            Me.LineR2.Y1 = Me.m_LineR2Y
+            Me.LineR2.Y2 = Me.m_LineR2Y
+
             ' A long level-1 name under TabLevel 5 or 6 fills two stacked boxes. The name
             ' boxes double from 0.185 to 0.37 inch, and the amounts stretch to the bottom of
             ' the second line: 0.15 + 0.185 - 0 = 0.335 inch.
@@ -639,8 +683,9 @@ Public Class ZaiKsKessanshoKabuTateOutputEditSub
         Dim sngPageTotalRow As Single = pageTotalRow             'ページの高さをセットする
 
         ' Rows are read by index in table order, not in the SortNo and Renban order of the
-        ' DataSource. Each row's height is estimated from its Level. Levels 1 and 2 use the
-        ' group header heights, and long Level 5 or 6 names use two text lines.
+        ' DataSource. Each row's height is estimated from its TabLevel and Level. TabLevels 1
+        ' and 2 use the group header heights, and long Level 1 names under TabLevel 5 or 6
+        ' use two text lines.
         For i As Integer = 1 To dataKensu
 
             ' 明細行の高さを求める
@@ -650,17 +695,18 @@ Public Class ZaiKsKessanshoKabuTateOutputEditSub
 
             ' バイト数から明細行の高さを求める
             Dim detailHeight As Single
-            If Me.m_CustomInfo.ZaiKessanshoKabuTateHokokuDs.C_ZaiKessanshoKabuTateHokoku(i - 1).Level = KaisouIti Then
+            If Me.m_CustomInfo.ZaiKessanshoKabuTateHokokuDs.C_ZaiKessanshoKabuTateHokoku(i - 1).TabLevel = 1 Then
                 ' 長項目（大）
                 detailHeight = Me.GroupHeader1.Height
-            ElseIf Me.m_CustomInfo.ZaiKessanshoKabuTateHokokuDs.C_ZaiKessanshoKabuTateHokoku(i - 1).Level = 2 Then
+            ElseIf Me.m_CustomInfo.ZaiKessanshoKabuTateHokokuDs.C_ZaiKessanshoKabuTateHokoku(i - 1).TabLevel = 2 Then
                 ' 長項目（小）
                 detailHeight = Me.GroupHeader2.Height
             Else
                 ' A name of 19 Shift_JIS bytes or more is estimated at 0.185 * 2 + 0.003 =
                 ' 0.373 inch. That is the same height Detail_Format gives the widened detail
                 ' section.
-                If (Me.m_CustomInfo.ZaiKessanshoKabuTateHokokuDs.C_ZaiKessanshoKabuTateHokoku(i - 1).Level = 5 OrElse Me.m_CustomInfo.ZaiKessanshoKabuTateHokokuDs.C_ZaiKessanshoKabuTateHokoku(i - 1).Level = 6) _
+                If (Me.m_CustomInfo.ZaiKessanshoKabuTateHokokuDs.C_ZaiKessanshoKabuTateHokoku(i - 1).TabLevel = MeiKaisouGo OrElse Me.m_CustomInfo.ZaiKessanshoKabuTateHokokuDs.C_ZaiKessanshoKabuTateHokoku(i - 1).TabLevel = MeiKaisouRoku) _
+                    AndAlso Me.m_CustomInfo.ZaiKessanshoKabuTateHokokuDs.C_ZaiKessanshoKabuTateHokoku(i - 1).Level = KaisouIti _
                     AndAlso fieldLength >= 19 Then
                     ' 科目名が19バイト以上の場合は2行分の高さとする
                     detailHeight = Me.LineItemName3.Height * 2 + 0.003F
@@ -681,7 +727,7 @@ Public Class ZaiKsKessanshoKabuTateOutputEditSub
 
             'ブレイク直前での改ページ
             If (sngPageTotalRow + rowHeight) <= settingHeight Then
-                sngPageTotalRow += sngPageTotalRow + detailHeight
+                sngPageTotalRow += detailHeight
             End If
 
 
