@@ -205,7 +205,7 @@ Public Class ZaiKsKessanshoKanjoBSOutputEditSub
         If m_CustomInfo.OutputStyleDs.M_ZaiOutputStyle(0).KessanChukiBesshiKbn = False Then
             Count = m_CustomInfo.ZaiKessanshoKyakuchuDs.C_ZaiKessanshoKyakuchu.Count
             'レポート フッター エリアのサブレポート（U）部の高さを算出
-            downGyoKanCell = (SubD.SubReport3DetailHeight + 0.0001) * Count
+            downGyoKanCell = SubD.SubReport3DetailHeight + 0.0001
         ElseIf m_CustomInfo.OutputStyleDs.M_ZaiOutputStyle(0).KessanChukiBesshiKbn = True Then
             ' With footnotes on a separate sheet they take no height, so the footnote loop adds
             ' nothing to the page fill.
