@@ -397,6 +397,7 @@ Public Class ZaiKsKessanshoKanjoHankanhiTanaoroshiOutputEditSub
         ' (0.197 each) and its top and bottom margins.
         pageUsedHeight = pageHeight - MainReportPageHeaderHeight - MainReportPageFooterHeight _
                         - reportDummy.PageSettings.Margins.Top - reportDummy.PageSettings.Margins.Bottom '用紙内容エリア高(印字内容エリア高)
+        reportDummy.Dispose()
 
         'サブレポートの明細1行分の高さを取得
         detailHeight = Me.Detail.Height + 0.0001F
