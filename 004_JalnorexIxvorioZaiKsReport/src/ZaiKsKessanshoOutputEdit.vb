@@ -123,6 +123,9 @@ Partial Public Class ZaiKsKessanshoOutputEdit
             ' The control is cleared first so that unknown codes, and codes that build no sub
             ' report, print nothing instead of the previous row's section.
             SubReport.Report = Nothing
+            If m_CustomInfo.KessanshoShiji.OutputShurui = OutputShuruiA3 Then
+                SubReport.Left = 0.23F
+            End If
             '処理区分　0:空白　10:表紙
             Select Case shorikbn
                 Case 0
