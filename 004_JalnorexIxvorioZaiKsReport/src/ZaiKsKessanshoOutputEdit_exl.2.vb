@@ -155,7 +155,7 @@ Partial Public Class ZaiKsKessanshoOutputEdit_exl
 
             If Not dataSource(i).IsNameRNull AndAlso Not dataSource(i).NameR.Equals(String.Empty) Then
                 '右側名称
-                If GetByte(dataSource(i).NameL) <= 24 Then
+                If GetByte(dataSource(i).NameR) <= 24 Then
                     xls.Cell("E" + rowIdx.ToString + ":H" + rowIdx.ToString).Attr.PosHorz = ExcelCreator.xlPosHorz.phEven
                 Else
                     xls.Cell("E" + rowIdx.ToString + ":H" + rowIdx.ToString).Attr.PosHorz = ExcelCreator.xlPosHorz.phCenter
