@@ -240,7 +240,7 @@ Partial Public Class ZaiKsKessanshoOutputEdit_exl
 
                             End Select
 
-                            If .NameOutPutPos > 0 And .NameL.Length < 23 - .NameOutPutPos * 2 Then
+                            If .NameOutPutPos > 0 And GetByte(.NameL) < 23 - .NameOutPutPos * 2 Then
                                 Select Case .NameKakkoKbn
                                     Case "1"
                                         exl.Cell("I" & CStr(RowCtr)).Value = "】"
@@ -254,8 +254,8 @@ Partial Public Class ZaiKsKessanshoOutputEdit_exl
                             End If
 
                             ' This is the complement of the previous test: for any whole
-                            ' Length exactly one of the two writes happens.
-                            If .NameOutPutPos > 0 And .NameL.Length > 22 - .NameOutPutPos * 2 Then
+                            ' byte count exactly one of the two writes happens.
+                            If .NameOutPutPos > 0 And GetByte(.NameL) > 22 - .NameOutPutPos * 2 Then
                                 Select Case .NameKakkoKbn
                                     Case "1"
                                         exl.Cell("K" & CStr(RowCtr)).Value = "】"
