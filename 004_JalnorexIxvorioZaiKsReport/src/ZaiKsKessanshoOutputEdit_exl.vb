@@ -305,7 +305,7 @@ Partial Public Class ZaiKsKessanshoOutputEdit_exl
                     ' exists, and the current SyoriKbn always matches it (33 with HankanhiDs,
                     ' 43 with TanaoroshiDs).
                     Case 33, 43
-                        If Me.m_HikakuHankanhiTanaoroshiOutputFlg = False Then
+                        If Me.m_HikakuHankanhiTanaoroshiOutputFlg = False AndAlso Me.m_HikakuHankanhiTanaoroshiKoseihiOutputFlg = False Then
                             If Not customInfo.OutputStyleDs.M_ZaiOutputStyle(0).HikakuKessanKoseihiKbn Then
                                 report.Sheet(HikakuHankanhiTanaoroshi)
 
