@@ -45,7 +45,7 @@ Public Class ZaiKsCSVKessanshoOutputUILogic
             End If
 
 
-            Dim lg As New ZaiKsCSVKessanshoBusinessLogicGW
+            Using lg As New ZaiKsCSVKessanshoBusinessLogicGW
             Dim loopflg As Boolean = False
 
             ' The dialog is reopened after every failed check until a merge succeeds or the user
@@ -109,7 +109,7 @@ Public Class ZaiKsCSVKessanshoOutputUILogic
                     End If
                 End If
             End While
-            lg.Dispose() : lg = Nothing
+            End Using
             If isDssCall Then
                 UIUtil.ShowInfomationMessage("CSV形式決算書は出力されません。", MessageBoxButtons.OK, MessageBoxIcon.Information, False)
             End If
@@ -134,8 +134,10 @@ Public Class ZaiKsCSVKessanshoOutputUILogic
         Dim resultcode As String = String.Empty
         Try
             'データの取得
-            Dim lg As New ZaiKsCSVKessanshoBusinessLogicGW
-            Dim result_data As ZaiKsCSVKessanshoResultData = lg.GetData(usercontext)
+            Dim result_data As ZaiKsCSVKessanshoResultData
+            Using lg As New ZaiKsCSVKessanshoBusinessLogicGW
+                result_data = lg.GetData(usercontext)
+            End Using
             If result_data.Message <> String.Empty Then
                 UIUtil.ShowMessage(usercontext, result_data.Message, "", "", "", "", "", "")
                 Return String.Empty
@@ -205,7 +207,7 @@ Public Class ZaiKsCSVKessanshoOutputUILogic
             ' Any collected character means the file is not written. Each character is listed
             ' once, and tab, CR and LF are shown as text so they are visible.
             If FileString.Length <> 0 Then
-                UIUtil.ShowMessage(usercontext, "Zai_Err_CSVKessanMultipleFile", "DESCRIPTION", "電子申告では使用できない文字を使用しています。", "MOTION", "決算書の内容、顧問先名称及び勘定科目名称を確認してください。", "ERROECONTENTS", "＜使用不可文字＞" & vbCrLf & String.Join(" ", FileString.ToString.Distinct.Select(Function(x) x.ToString).ToArray).Replace(vbTab, "0x09").Replace(vbCr, "0x13").Replace(vbLf, "0x10"))
+                UIUtil.ShowMessage(usercontext, "Zai_Err_CSVKessanMultipleFile", "DESCRIPTION", "電子申告では使用できない文字を使用しています。", "MOTION", "決算書の内容、顧問先名称及び勘定科目名称を確認してください。", "ERROECONTENTS", "＜使用不可文字＞" & vbCrLf & String.Join(" ", FileString.ToString.Distinct.Select(Function(x) x.ToString).ToArray).Replace(vbTab, "0x09").Replace(vbCr, "0x0D").Replace(vbLf, "0x0A"))
                 Return String.Empty
             End If
 
@@ -489,7 +491,10 @@ Public Class ZaiKsCSVKessanshoOutputUILogic
                 GetValue(DirectCast(instanceList(0), XmlElement), valueData)
 
                 'e-Tax勘定科目の取得
-                Dim eTaxKanjoKamokuData As ZaiEtaxKanjoKamokuData = New ZaiKsCSVKessanshoBusinessLogicGW().GetETaxKanjoKamokuData(usercontext)
+                Dim eTaxKanjoKamokuData As ZaiEtaxKanjoKamokuData
+                Using lg As New ZaiKsCSVKessanshoBusinessLogicGW
+                    eTaxKanjoKamokuData = lg.GetETaxKanjoKamokuData(usercontext)
+                End Using
 
                 '各々の項目をCSV形式に変換
                 csv_format = New StringBuilder
@@ -916,7 +921,7 @@ Public Class ZaiKsCSVKessanshoOutputUILogic
                     Next
                     ' The repeat count comes from the highest numbered key "item_N". For example,
                     ' keys P, P_2 and P_3 give 3 tables. With no numbered key there is 1 table.
-                    Dim repeatValueKey As KeyValuePair(Of String, String) = valueData.Where(Function(x) x.Key.StartsWith(item & "_")).OrderByDescending(Function(x) x.Key).ElementAtOrDefault(0)
+                    Dim repeatValueKey As KeyValuePair(Of String, String) = valueData.Where(Function(x) x.Key.StartsWith(item & "_")).OrderByDescending(Function(x) Val(x.Key.Split("_")(1))).ElementAtOrDefault(0)
                     If repeatValueKey.Key IsNot Nothing Then
                         If repeatValueKey.Key.Split("_").Length <> 1 Then
                             repeatCount = CInt(repeatValueKey.Key.Split("_")(1))
@@ -939,7 +944,7 @@ Public Class ZaiKsCSVKessanshoOutputUILogic
                         ' The first table reads the unnumbered key, and table n reads "_n". The
                         ' code column always uses keyName without the table number.
                         Dim valueKey As String = String.Format("{0}{1}", keyName, If(table = 1, "", "_" & table.ToString))
-                        If nameData.ContainsKey(valueKey) Then
+                        If nameData.ContainsKey(keyName) Then
                             csv.AppendFormat("{1},{2},{3},{4},{5}{0}", vbCrLf, If(nameData.ContainsKey(keyName), CSVValueDoubleQuoteSupplement(nameData(keyName)), ""), If(valueData.ContainsKey(valueKey), If(TypeStr <> "T", CSVValueDoubleQuoteSupplement(valueData(valueKey).Replace(vbLf, vbCrLf)), ""), ""), TypeStr, branch, keyName)
                         End If
                     Next
@@ -982,7 +987,7 @@ Public Class ZaiKsCSVKessanshoOutputUILogic
                 If values.ContainsKey(node.LocalName) Then
                     ' A repeated element name gets a numbered key. If no other key shares the name
                     ' as a prefix, the occurrences are stored as X, X_2 and X_3.
-                    Dim id As Integer = values.Where(Function(x) x.Key.StartsWith(node.LocalName)).Count
+                    Dim id As Integer = values.Where(Function(x) Regex.IsMatch(x.Key, "^" & Regex.Escape(node.LocalName) & "(_\d+)?$")).Count
                     values.Add(String.Format("{0}_{1}", node.LocalName, id + 1), node.InnerText)
                 Else
                     values.Add(node.LocalName, node.InnerText)
