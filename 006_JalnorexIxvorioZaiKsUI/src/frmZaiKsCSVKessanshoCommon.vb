@@ -111,7 +111,7 @@ Public Class frmZaiKsCSVKessanshoCommon
                 If resData.ErrorID = ZaiKsCSVKessanshoReaderResultData.ErrID.FAILED_USUABLE_CHR Then
                     ' Each unusable character is listed once. Tab, CR and LF are replaced with
                     ' text labels so they are visible in the message.
-                    errstr = "＜使用不可文字＞" & vbCrLf & String.Join(" ", resData.ErrorUunusableChr.ToArray.Distinct.ToArray.Select(Function(x) x.ToString).ToArray).Replace(vbTab, "0x09").Replace(vbCr, "0x13").Replace(vbLf, "0x10")
+                    errstr = "＜使用不可文字＞" & vbCrLf & String.Join(" ", resData.ErrorUunusableChr.ToArray.Distinct.ToArray.Select(Function(x) x.ToString).ToArray).Replace(vbTab, "0x09").Replace(vbCr, "0x0D").Replace(vbLf, "0x0A")
                 ElseIf resData.ErrorRowIndex = 0 Then
                     ' A row index of 0 means the error is not tied to a row, so the full path
                     ' is shown. Otherwise only the file name and the row number are shown.
