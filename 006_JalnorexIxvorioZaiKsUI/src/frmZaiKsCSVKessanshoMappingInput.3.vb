@@ -67,7 +67,7 @@ Partial Public Class frmZaiKsCSVKessanshoMappingInput
                     buf = cboIndustry.FindObject("11", TargetMember.Value)
             End Select
             'コンボに選択が出来ないのを回避するため、事業の種類を設定
-            If buf.Count <> 0 Then
+            If buf IsNot Nothing AndAlso buf.Count <> 0 Then
                 ' The initial industry gets " *" appended to its display text and is kept in
                 ' baseIndustry as the reference for later changes.
                 cboIndustry.SelectedItem = buf.Item(0)
@@ -411,7 +411,7 @@ Partial Public Class frmZaiKsCSVKessanshoMappingInput
                     If NullReplace.NInt(dgdZaimu.ActiveSheet.ActiveCell.Value) = 0 AndAlso Not isCellEdit Then
                         strIndustry = cboIndustry.SelectedItem.Value.ToString()
                     Else
-                        strIndustry = dgdZaimu.ActiveSheet.ActiveCell.Value.ToString()
+                        strIndustry = NullReplace.NStr(dgdZaimu.ActiveSheet.ActiveCell.Value)
                     End If
                     ' Column 5 holds the element code. When a code is present the pair is checked
                     ' and the method returns, so the clear and range checks below apply only when
