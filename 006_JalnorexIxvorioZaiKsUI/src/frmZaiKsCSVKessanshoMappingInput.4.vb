@@ -123,10 +123,10 @@ Partial Public Class frmZaiKsCSVKessanshoMappingInput
                         End If
                     End If
                     ' Otherwise the cursor goes to column 5 of the row above. The exception is
-                    ' column 5 with a visible left column, where the sheet's own NextCell
-                    ' action runs instead.
+                    ' column 5 with a visible left column, where the cursor moves back to
+                    ' column 4 of the same row instead.
                     If Not nextColumnHidden AndAlso column = 5 Then
-                        dgdZaimu.ActiveSheet.KeyAction(GrapeCity.Win.ElTabelle.KeyAction.NextCell)
+                        dgdZaimu.ActiveSheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(4, row)
                     Else
                         dgdZaimu.ActiveSheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(5, row - 1)
                     End If
