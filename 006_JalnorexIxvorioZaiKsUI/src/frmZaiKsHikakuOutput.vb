@@ -437,7 +437,7 @@ Public Class frmZaiKsHikakuOutput
                     ' Pads each name to 16 display columns, with full-width characters counted as
                     ' two. For example, "現金" is 4 bytes and gets 12 spaces, and "ABC" is 3 bytes
                     ' and gets 13, so the codes line up in the message box.
-                    msg.AppendFormat("{0}{1}:{2}{3}", demiliter, ent.KamokuCodeChar, ent.KamokuHyojiName, Space(16 - LenB(ent.KamokuHyojiName)))
+                    msg.AppendFormat("{0}{1}:{2}{3}", demiliter, ent.KamokuCodeChar, ent.KamokuHyojiName, Space(Math.Max(0, 16 - LenB(ent.KamokuHyojiName))))
                     i += 1
                 Next
 
