@@ -154,8 +154,7 @@ Public Class frmZaiKsInputShiji
                     Dim inputShijiResultData As ZaiKsInputShijiResultData = inputShijiBL.GetData(UserContext)
                     Dim zaiBasicInfo As Zai.Fw.Data.ZaiBasicInfoData = inputShijiResultData.ZaiBasicInfo
 
-                    If zaiBasicInfo.M_ZaiBasicInfo(0).SaishuShoriTsukiToki = 0 And _
-                        zaiBasicInfo.M_ZaiBasicInfo(0).SaishuShoriTsukiToki.Equals(DBNull.Value) Then
+                    If zaiBasicInfo.M_ZaiBasicInfo(0).SaishuShoriTsukiToki = 0 Then
                         uclFromOutputMonth.Value = Nothing
                     Else
                         Dim tsukiCheckBL As New Zai.Fw.UI.ServiceGateway.ZaiFwTsukisuCalcLogicGW
