@@ -1074,6 +1074,10 @@ Public Class frmZaiKsKabunushiShihon
         ' An exception shows the message and the function returns its default False.
         Try
             Dim successFlg As Boolean = False
+            If Not shtKessanshoKabunushi.ActiveCell Is Nothing Then
+                shtKessanshoKabunushi.Item(shtKessanshoKabunushi.ActivePosition.Column, shtKessanshoKabunushi.ActivePosition.Row).Text = shtKessanshoKabunushi.ActiveCell.Text
+            End If
+            Call SumCell()
             ' PageSave and GetData run only when SagakuSonekiCheck returns False, and the value
             ' returned here is that same result. PageSave is called before GetData copies the
             ' sheet into the data set.
@@ -1384,6 +1388,7 @@ Public Class frmZaiKsKabunushiShihon
 
         '文字列の幅を取得する
         Dim w As Single = g.MeasureString(value, TargetFont).Width
+        g.Dispose()
         Dim strFont As System.Drawing.Font
         ' 138 is compared with the MeasureString width.
         If w > 138 Then
