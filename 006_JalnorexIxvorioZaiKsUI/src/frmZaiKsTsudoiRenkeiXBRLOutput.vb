@@ -87,10 +87,10 @@ Public Class frmZaiKsTsudoiRenkeiXBRLOutput
         Dim SakiFileFol As String = exportFolderPath
         Dim saveFolder As String = Path.Combine(SakiFileFol, ZaiFwUIUtil.FileNameCheck("RHO0010_" & UserContext.Komonsaki.KomonsakiID & "_" & UserContext.Komonsaki.Name & ".XTX", ""))
 
+        Dim wKomonsakiName As String = oUserContext.Komonsaki.Name
         Try
 
             '作成
-            Dim wKomonsakiName As String = oUserContext.Komonsaki.Name
             oUserContext.Komonsaki.Name = cnvRenzokuSpace(oUserContext.Komonsaki.Name).Trim()
 
             Dim oReport As XBRL.Report.ZaiXBRLReportLogic = XBRL.Report.ZaiXBRLReportLogic.Create(oUserContext)
@@ -130,8 +130,12 @@ Public Class frmZaiKsTsudoiRenkeiXBRLOutput
         Catch ex As Exception
             UIUtil.ShowErrorMessage("XBRL決算書出力中にエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Error, False)
             Exit Sub
+        Finally
+            oUserContext.Komonsaki.Name = wKomonsakiName
         End Try
 
+        Dim sr As System.IO.StreamReader = Nothing
+        Dim sw As System.IO.StreamWriter = Nothing
         Try
             '２つのXMLディクメントをマージしてひとつに
             xmlDoc.Load(Kessanmatuputu)
@@ -151,8 +155,8 @@ Public Class frmZaiKsTsudoiRenkeiXBRLOutput
             ' from it, and the .tmp is deleted only after both streams are closed.
             SaveXml(oUserContext, xmlDoc, saveFolder & ".tmp")
 
-            Dim sr As New System.IO.StreamReader(saveFolder & ".tmp", System.Text.Encoding.GetEncoding("UTF-8"))
-            Dim sw As New System.IO.StreamWriter(saveFolder, False, System.Text.Encoding.GetEncoding("UTF-8"))
+            sr = New System.IO.StreamReader(saveFolder & ".tmp", System.Text.Encoding.GetEncoding("UTF-8"))
+            sw = New System.IO.StreamWriter(saveFolder, False, System.Text.Encoding.GetEncoding("UTF-8"))
 
             Dim XMLData As String
 
@@ -185,6 +189,16 @@ Public Class frmZaiKsTsudoiRenkeiXBRLOutput
             UIUtil.ShowErrorMessage(oEx.Message, oEx, MessageBoxButtons.OK, MessageBoxIcon.Error, False)
         Catch ex As Exception
             UIUtil.ShowErrorMessage("XBRL決算書の作成中にエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Error, False)
+        Finally
+            If sr IsNot Nothing Then
+                sr.Close()
+            End If
+            If sw IsNot Nothing Then
+                sw.Close()
+            End If
+            If System.IO.File.Exists(saveFolder & ".tmp") Then
+                System.IO.File.Delete(saveFolder & ".tmp")
+            End If
         End Try
 
     End Sub
