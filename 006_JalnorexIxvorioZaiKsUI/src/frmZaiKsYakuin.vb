@@ -512,7 +512,7 @@ Public Class frmZaiKsYakuin
             Next
 
             dvZaiKsYakuin = YakuinData.M_CmmKomonsakiYakuinInfo.DefaultView
-            dvZaiKsYakuin.RowFilter = "NOT (" & String.Join(" AND ", CmbItems.ToArray) & ")"
+            dvZaiKsYakuin.RowFilter = "NOT (" & String.Join(" OR ", CmbItems.ToArray) & ")"
 
 
             Dim KeyGnc1 As String = "PostName"               '役職名選択項目
@@ -565,7 +565,7 @@ Public Class frmZaiKsYakuin
 
                 ytMax = Me.shtKessanshoYakuin.BottomRight
                 ' The sheet scrolls down one row by moving the top visible row.
-                If ytMax.Row < Me.shtKessanshoYakuin.Rows.Count Then
+                If ytMax.Row < Me.shtKessanshoYakuin.Rows.Count - 1 Then
                     Me.shtKessanshoYakuin.TopLeft = New _
                         Position(Me.shtKessanshoYakuin.TopLeft.Column, Me.shtKessanshoYakuin.TopLeft.Row + 1)
                 End If
@@ -573,7 +573,7 @@ Public Class frmZaiKsYakuin
             ElseIf Me.shtKessanshoKansayaku.ContainsFocus Then
 
                 ytMax = Me.shtKessanshoKansayaku.BottomRight
-                If ytMax.Row < Me.shtKessanshoKansayaku.Rows.Count Then
+                If ytMax.Row < Me.shtKessanshoKansayaku.Rows.Count - 1 Then
                     Me.shtKessanshoKansayaku.TopLeft = New _
                         Position(Me.shtKessanshoKansayaku.TopLeft.Column, Me.shtKessanshoKansayaku.TopLeft.Row + 1)
                 End If
@@ -973,7 +973,7 @@ Public Class frmZaiKsYakuin
                 Fnc.SF6KeyText = "明細前進"             'SF6KeyDown GoToNextRow
                 Fnc.SF6Enabled = True
                 Fnc.SF7KeyText = "明細後退"             'SF7KeyDown GoToPreviousRow
-                Fnc.SF8Enabled = True
+                Fnc.SF7Enabled = True
                 Fnc.SF8KeyText = String.Empty           'SF8KeyDown ProductCareerPaper
                 Fnc.SF9KeyText = String.Empty           'SF9KeyDown SelectPrintData
                 Fnc.SF10KeyText = String.Empty          'SF10KeyDown PickRowsToEmbed
