@@ -286,15 +286,19 @@ Public Class VZaiShiwakeDenpyoInputDac
         parameter.Add("@ZennenNaibuID", zennenNaibuID)
 
         ' SQL実行
-        If con Is Nothing Then
-            ' The script is read once per call, in whichever branch runs, and sent as a single
-            ' batch.
-            Return MyBase.ExecSelect(sql.ReadToEnd(), parameter, _
-                                     New DacBase.GetDataSet(AddressOf GetNameMatchSuitochoDataSet), dataVersion)
-        Else
-            Return MyBase.ExecSelect(con, trans, sql.ReadToEnd(), parameter, _
-                                     New DacBase.GetDataSet(AddressOf GetNameMatchSuitochoDataSet), dataVersion)
-        End If
+        Try
+            If con Is Nothing Then
+                ' The script is read once per call, in whichever branch runs, and sent as a single
+                ' batch.
+                Return MyBase.ExecSelect(sql.ReadToEnd(), parameter, _
+                                         New DacBase.GetDataSet(AddressOf GetNameMatchSuitochoDataSet), dataVersion)
+            Else
+                Return MyBase.ExecSelect(con, trans, sql.ReadToEnd(), parameter, _
+                                         New DacBase.GetDataSet(AddressOf GetNameMatchSuitochoDataSet), dataVersion)
+            End If
+        Finally
+            sql.Close()
+        End Try
     End Function
 
     ''' <summary>
