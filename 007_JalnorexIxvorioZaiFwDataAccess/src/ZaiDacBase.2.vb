@@ -375,7 +375,7 @@ Public MustInherit Class ZaiDacBase
 
 
         Catch ex As Exception
-            trans.Rollback()
+            If trans IsNot Nothing Then trans.Rollback()
             Throw
         Finally
             If isOpenTrans Then trans.Dispose() : trans = Nothing
