@@ -382,7 +382,7 @@ Partial Public Class ZaiFwDataConvertDac
         sqlStr.Append("   WHEN [M_ZaiKazeiKbn].KazeiKbn IN(74,75,76) THEN '課税' ")
         sqlStr.Append("   WHEN [M_ZaiKazeiKbn].KazeiKbn IN(80,81,82) THEN '不課税' ")
         sqlStr.Append("   ELSE [M_ZaiKazeiKbn].HyojiName1 END ")
-        sqlStr.Append(" WHERE KazeiKbn IN(74,75,76,80,81,82);")
+        sqlStr.Append(" WHERE JimushoID=@JimushoID and KazeiKbn IN(74,75,76,80,81,82);")
 
         '登録処理実行
         If con Is Nothing Then
