@@ -233,7 +233,9 @@ Public Class ZaiGetsujiSelecterInfoDac
                 ' With an internal connection, a failure is rolled back and reported as return
                 ' value 1 instead of an exception. With a caller's connection, the exception
                 ' is rethrown and the transaction is left to the caller.
-                trans.Rollback()
+                If trans IsNot Nothing Then
+                    trans.Rollback()
+                End If
 
                 ' 終了
                 Return 1
