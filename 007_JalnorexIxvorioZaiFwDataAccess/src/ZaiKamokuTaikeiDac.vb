@@ -267,9 +267,9 @@ Public Class ZaiKamokuTaikeiDac
         Dim Params As New ParameterCollection
         Dim value As Integer = 0
 
-        Dim SQL As String = "SELECT MAX(KamokuTaikeiNaibuID) FROM M_ZaiKamokuTaikei"
+        Dim SQL As String = "SELECT MAX(KamokuTaikeiNaibuID) FROM M_ZaiKamokuTaikei WHERE JimushoID = @JimushoID"
 
-        Params.Add("@JimushoID", "JimushoID")
+        Params.Add("@JimushoID", jimusyoID)
 
         If con Is Nothing Then
             value = CType(Me.ExecScalar(SQL, Params, 0), Integer)
