@@ -395,11 +395,11 @@ Public Class ZaiKanjoKamokuGenponDac
         ' (1, 3) and (2, 1).
         sb = "SELECT KamokuTaikeiNaibuID, COUNT(*) AS 'Count'"
         sb &= " FROM M_ZaiKanjoKamokuGenpon"
-        sb &= " WHERE (ShiyoKbn = 1)"
+        sb &= " WHERE (JimushoID = @JimushoID) AND (ShiyoKbn = 1)"
         sb &= " GROUP BY KamokuTaikeiNaibuID"
         sb &= " ORDER BY KamokuTaikeiNaibuID"
 
-        paramList.Add("@JimushoID", "JimushoID")
+        paramList.Add("@JimushoID", JimushoID)
 
         ' The table name must match the one GetData adds. A name lookup on DataTableCollection
         ' returns Nothing for an unknown name, so a mismatch returns Nothing to the caller.
