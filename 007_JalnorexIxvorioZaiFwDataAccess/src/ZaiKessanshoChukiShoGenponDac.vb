@@ -77,8 +77,6 @@ Public Class ZaiKessanshoChukiShoGenponDac
     sql &= "DaiKomokuID = @DaiKomokuID "
     sql &= "AND "
     sql &= "ShoKomokuID = @ShoKomokuID "
-    sql &= "AND "
-    sql &= "ItemKbn = @ItemKbn "
     sql &= "ORDER BY "
     sql &= "JimushoID, "
     sql &= "DaiKomokuID, "
