@@ -18,7 +18,7 @@ Public Class ZaiMenuBarControlDac
     ''' <summary>型付データセットのデータセットID</summary>
     Public ReadOnly Property TypeDataSetId() As String Implements ZaiDacInterface.TypeDataSetId
         Get
-            Return "ZaiMenuControlData"
+            Return "ZaiMenuBarControlData"
         End Get
     End Property
 #End Region
