@@ -175,11 +175,12 @@ Public Class ZaiProjectGenkaKamokuDac
             Next
 
             '新規データを追加
-            Me.InsertInfo(ds, bCon, bTrans, DataVersion, UserID)
+            Dim ret As Integer = Me.InsertInfo(ds, bCon, bTrans, DataVersion, UserID)
 
             If bIsConTrans Then
                 bTrans.Commit()
             End If
+            Return ret
         Catch ex As SqlClient.SqlException
 
             ' Only SqlException is caught here. It is rolled back and rethrown as a general
