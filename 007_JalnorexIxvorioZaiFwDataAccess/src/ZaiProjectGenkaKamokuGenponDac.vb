@@ -139,6 +139,7 @@ Public Class ZaiProjectGenkaKamokuGenponDac
         ' transaction. With a caller's con, it uses trans as given and leaves commit, rollback and
         ' disposal to the caller.
         Dim bIsConTrans As Boolean = (con Is Nothing)
+        Dim iResult As Integer = 0
         Dim bCon As SqlClient.SqlConnection
         Dim bTrans As SqlClient.SqlTransaction
         If (bIsConTrans) Then
@@ -160,7 +161,7 @@ Public Class ZaiProjectGenkaKamokuGenponDac
 
                 ' The delete filters on JimushoID alone, so passing 0 still removes all of the
                 ' office's rows before the insert.
-                Me.DeleteInfo( _
+                iResult += Me.DeleteInfo( _
                 NullReplace.NStr(dataRow("JimushoID")) _
                 , 0 _
                 , bCon, bTrans, DataVersion)
@@ -168,7 +169,7 @@ Public Class ZaiProjectGenkaKamokuGenponDac
             Next
 
             '新規データを追加
-            Me.InsertInfo(ds, bCon, bTrans, DataVersion, UserID)
+            iResult += Me.InsertInfo(ds, bCon, bTrans, DataVersion, UserID)
 
 
             If bIsConTrans Then
@@ -194,6 +195,7 @@ Public Class ZaiProjectGenkaKamokuGenponDac
                 End If
             End If
         End Try
+        Return iResult
 
     End Function
 
