@@ -56,6 +56,8 @@ Public Class ZaiShikinGuriNameDac
         sql += "FROM  M_ZaiShikinGuriName "
         sql += "where JimushoID = @JimushoID "
         sql += "AND "
+        sql += "GyoshuKbn = @GyoshuKbn "
+        sql += "AND "
         sql += "ShikinGuriCode = @ShikinGuriCode "
         sql += "ORDER BY "
         sql += "JimushoID, "
