@@ -186,6 +186,7 @@ Public Class ZaiTodayInvoiceInfoDac
                        " FROM" & _
                        " #Torihikisaki AS t0" & _
                        " WHERE" & _
+                       " t0.SerchNumber IS NOT NULL AND" & _
                        " NOT EXISTS(SELECT *" & _
                        " FROM" & _
                        " T_ZaiTodayInvoiceInfo AS t1" & _
