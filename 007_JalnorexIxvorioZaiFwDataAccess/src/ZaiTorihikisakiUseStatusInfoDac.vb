@@ -179,7 +179,9 @@ Public Class ZaiTorihikisakiUseStatusInfoDac
             ' ExecMarge result.
             trans.Commit()
         Catch ex As Exception
-            trans.Rollback()
+            If Not trans Is Nothing Then
+                trans.Rollback()
+            End If
             Throw
         Finally
             If Not trans Is Nothing Then
