@@ -38,6 +38,7 @@ Public Class ZaiHjHibetsuShukeiOutputDac
         Dim cmtTimeOut As Integer
 
         dbConnection = Connection.Create(ConnectionName.FINANCE_ENTRY)
+        Try
         cmd = dbConnection.CreateCommand
 
         cmd.CommandType = CommandType.Text
@@ -67,6 +68,9 @@ Public Class ZaiHjHibetsuShukeiOutputDac
         ' ds is reassigned to the DataSet ExecSelect returns. That DataSet comes from
         ' GetZaiShiwakeDenpyoData, so the rows load into the typed voucher set.
         ds = ExecSelect(strSql, paramList, AddressOf GetZaiShiwakeDenpyoData, cnt)
+        Finally
+            If dbConnection IsNot Nothing Then dbConnection.Dispose()
+        End Try
 
 
         Return ds
