@@ -57,7 +57,11 @@ Public Class ZaiHjNenkanShukeiOutputDac
         da = New SqlDataAdapter(cmd)
 
         '取得処理を行う
-        Return ExecSelect(strSql, paramList, AddressOf GetZaiShiwakeDenpyoData, cnt)
+        Try
+            Return ExecSelect(strSql, paramList, AddressOf GetZaiShiwakeDenpyoData, cnt)
+        Finally
+            dbConnection.Dispose()
+        End Try
 
     End Function
     ''' <summary>
