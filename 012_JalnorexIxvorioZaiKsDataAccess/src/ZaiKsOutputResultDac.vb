@@ -47,6 +47,7 @@ Public Class ZaiKsOutputResultDac
             SelectData = data
 
         Catch ex As Exception
+            Throw
 
         End Try
 
