@@ -3,6 +3,7 @@ Imports System.Runtime.InteropServices
 Imports System.Runtime.InteropServices.Marshal
 Imports System.Reflection
 Imports System.ComponentModel
+Imports System.Globalization
 
 Namespace Evrilix.Fw.Report
     ''' <summary>
@@ -125,7 +126,7 @@ Namespace Evrilix.Fw.Report
 
         Public Function Version() As Decimal
             If xlsApp IsNot Nothing Then
-                Return CDec(xlsApp.GetType.InvokeMember("Version", BindingFlags.GetProperty, Nothing, xlsApp, Nothing))
+                Return Convert.ToDecimal(xlsApp.GetType.InvokeMember("Version", BindingFlags.GetProperty, Nothing, xlsApp, Nothing), CultureInfo.InvariantCulture)
             End If
             ' In a Decimal function Nothing becomes 0, so 0 means no application.
             Return Nothing
