@@ -171,7 +171,7 @@ Namespace Zai.Fw.Report
             If Me.m_Category <> ZaiFwConst.Category.NoneCategory Then
                 Dim selectedColor As ZaiFwConst.CategoryColor
                 Dim colorList As ZaiCategoryColorData()
-                If Not Me.ParentReport Is Nothing Then
+                If Not Me.ParentReport Is Nothing AndAlso DirectCast(Me.ParentReport, ZaiFwAREditBase).ParentColorList IsNot Nothing Then
                     selectedColor = DirectCast(Me.ParentReport, ZaiFwAREditBase).ParentCategoryColor
                     colorList = DirectCast(Me.ParentReport, ZaiFwAREditBase).ParentColorList
                 Else
@@ -396,6 +396,9 @@ Namespace Zai.Fw.Report
                         page.DrawImage(img, point.X, point.Y, rangaiDefault.X, rangaiDefault.Y)
                     End If
                 Next
+                If img IsNot Nothing Then
+                    img.Dispose()
+                End If
             End If
 
         End Sub
