@@ -209,12 +209,12 @@ Namespace Zai.Fw.Report
 
             If TypeOf Report Is EngineCOReportsDotNet Then
                 Dim corReport As EngineCOReportsDotNet = DirectCast(Report, EngineCOReportsDotNet)
-                corReport.DrawInfo("", "", trademarkPath, tradeAlign, TargetLayer, offsetXTrade, 0)
+                corReport.DrawInfo("", "", If(outputTrade, trademarkPath, String.Empty), tradeAlign, TargetLayer, offsetXTrade, 0)
                 corReport.DrawInfo(timeStamp, "", "", tsAlign, TargetLayer, offsetXTimeStamp, 0)
             ElseIf TypeOf Report Is EngineExcel Then
                 Dim excelReport As EngineExcel = DirectCast(Report, EngineExcel)
                 ' The Excel engine takes no offset or target layer.
-                excelReport.DrawInfo(timeStamp, tsAlign, trademarkPath)
+                excelReport.DrawInfo(timeStamp, tsAlign, If(outputTrade, trademarkPath, String.Empty))
             End If
         End Sub
 
@@ -405,10 +405,10 @@ Namespace Zai.Fw.Report
                             ' fails.
                             Dim hdc = g.GetHdc()
                             ' The ratio compares only the source and target widths, and the height
-                            ' reuses it, so the drawn image keeps its aspect ratio. A zero target
-                            ' width makes the ratio infinite, the CInt conversion throws, and the
+                            ' reuses it, so the drawn image keeps its aspect ratio. A zero source
+                            ' width makes the ratio invalid, the CInt conversion throws, and the
                             ' catch returns the original path.
-                            Dim sizeRatio = CType(metafile.Width, Double) / CType(width, Double)
+                            Dim sizeRatio = CType(width, Double) / CType(metafile.Width, Double)
 
                             Try
                                 Using newMetafile As New Metafile(correctionFilePath, hdc, New Rectangle(0, 0, width, height), MetafileFrameUnit.Pixel)
