@@ -110,7 +110,7 @@ Public Class frmZaiFwRangaiSettei
         LoadSetting(e.NewSelections(0).Key)
 
         ' nowNodeKey names the row that the next selection change and OK write back to.
-        nowNodeKey = Me.treReports.ActiveNode.Key
+        nowNodeKey = e.NewSelections(0).Key
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
