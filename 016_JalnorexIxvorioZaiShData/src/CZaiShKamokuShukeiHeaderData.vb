@@ -789,7 +789,9 @@ Public Class CZaiShKamokuShukeiHeaderData
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
             Dim ds As CZaiShKamokuShukeiHeaderData = New CZaiShKamokuShukeiHeaderData()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
-            ' The first wildcard allows zero or more elements from any namespace, validated laxly.
+            ' The first wildcard allows zero or more elements from the XML Schema namespace,
+            ' validated laxly.
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             any1.MinOccurs = New Decimal(0)
             any1.MaxOccurs = Decimal.MaxValue
             any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
