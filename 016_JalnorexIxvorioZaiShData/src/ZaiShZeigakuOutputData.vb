@@ -147,12 +147,12 @@ Public Class ZaiShZeigakuOutputData
 #End Region
 
     ''' <summary>
-    ''' Precondition: ShZeigakuOutput1Ds and ShZeigakuOutput2Ds must both be set, because each
-    ''' is disposed directly.
+    ''' Disposes ShZeigakuOutput1Ds and ShZeigakuOutput2Ds, skipping either one that is
+    ''' not set.
     ''' </summary>
     Public Sub Dispose()
-        Me.m_ShZeigakuOutput1Ds.Dispose()
-        Me.m_ShZeigakuOutput2Ds.Dispose()
+        If Me.m_ShZeigakuOutput1Ds IsNot Nothing Then Me.m_ShZeigakuOutput1Ds.Dispose()
+        If Me.m_ShZeigakuOutput2Ds IsNot Nothing Then Me.m_ShZeigakuOutput2Ds.Dispose()
     End Sub
 
 End Class
