@@ -3,13 +3,13 @@ Partial Class frmZaiKcKazeiShiireOyobiKazeiKamotsu
 
     'UserControl がコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        If disposing AndAlso components IsNot Nothing Then
+        If disposing Then
             If Me.m_KazeiMeisaiData IsNot Nothing Then
                 Me.m_KazeiMeisaiData.Dispose()
                 Me.m_KazeiMeisaiData = Nothing
             End If
 
-            components.Dispose()
+            If components IsNot Nothing Then components.Dispose()
         End If
         MyBase.Dispose(disposing)
     End Sub
