@@ -379,10 +379,10 @@ Partial Public Class frmZaiKcShiwakeErrorCheckShiji
                 m_Cnt += 1
             Next
 
-            ' Blanking runs only when fewer than 16 patterns were loaded, and then covers rows
+            ' Blanking runs whenever rows remain after the loaded patterns, and then covers rows
             ' m_Cnt through PatternMax inclusive. For example, 5 patterns leave rows 5 to 17 with
             ' a disabled check cell, value 0 and an empty, editable name.
-            If m_Cnt < 16 Then
+            If m_Cnt <= PatternMax Then
                 For intIdx = m_Cnt To PatternMax
                     shtSearchPattern(0, intIdx).Enabled = False
                     shtSearchPattern(0, intIdx).Value = 0
@@ -448,12 +448,13 @@ Partial Public Class frmZaiKcShiwakeErrorCheckShiji
                 Throw New Pap05ArgumentException("期区分にエラーデータがありました。")
             End If
 
-            ' After an exception the function returns Nothing, which is Date.MinValue, not the
-            ' 1900/01/01 value checked by SetDate.
+            ' After an exception the function returns 1900/01/01, the no-date value checked by
+            ' SetDate.
             Return dtmNengappi
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("出力月（自）からチェック期間（自）を算出でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            Return Date.Parse("1900/01/01")
         End Try
 
     End Function
@@ -539,8 +540,8 @@ Partial Public Class frmZaiKcShiwakeErrorCheckShiji
     Private Function IsCheckInput() As Boolean
 
         ' True means a range error was shown, the fields were marked and focus was moved. False
-        ' means the checks passed or were skipped. An exception also ends in False, the default
-        ' Boolean, after its message.
+        ' means the checks passed or were skipped. An exception ends in True after its
+        ' message.
         Try
             'サービスゲートウェイインスタンス生成
             Dim logic As New Jalnorex.Ixvorio.Zai.Fw.UI.ServiceGateway.ZaiFwTsukisuCalcLogicGW()
@@ -596,6 +597,7 @@ Partial Public Class frmZaiKcShiwakeErrorCheckShiji
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("「チェック期間」の入力範囲チェックでエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            Return True
         End Try
 
     End Function
