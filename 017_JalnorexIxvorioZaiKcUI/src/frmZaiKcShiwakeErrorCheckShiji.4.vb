@@ -156,6 +156,7 @@ Partial Public Class frmZaiKcShiwakeErrorCheckShiji
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("出力月のエラーチェックでエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            Return True
         End Try
     End Function
 
