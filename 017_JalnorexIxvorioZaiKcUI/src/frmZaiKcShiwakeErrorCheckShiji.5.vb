@@ -305,7 +305,7 @@ Partial Public Class frmZaiKcShiwakeErrorCheckShiji
                 '複写元のデータ
                 replaceDataRow = m_ZaiShiwakeErrCheckData.M_ZaiShiwakeErrCheck(toIndex)
                 '変更対象データ
-                beforeDataRow = m_ZaiShiwakeErrCheckData.M_ZaiShiwakeErrCheck(toIndex + 1)
+                beforeDataRow = m_ZaiShiwakeErrCheckData.M_ZaiShiwakeErrCheck(SearchFromIndex(activePositionRow))
 
                 ' JimushoID, NaibuID and SerialNumber are left as they are, so the target
                 ' keeps its identity and position. DeleteKbn and SortNumber, further down, are
