@@ -126,10 +126,11 @@ Partial Public Class frmZaiKcShiwakeErrorCheckShiji
 
                 '更新処理
                 'テーブルに設定ボタンで設定した情報が入っているか確認
-                For count As Integer = 0 To m_ZaiShiwakeErrCheckData.M_ZaiShiwakeErrCheck.Count - 1
+                For count As Integer = m_ZaiShiwakeErrCheckData.M_ZaiShiwakeErrCheck.Count - 1 To 0 Step -1
                     '検索パターン名が空の場合は行を削除する処理を行う
                     If m_ZaiShiwakeErrCheckData.M_ZaiShiwakeErrCheck(count).SearchPatternName.Equals(String.Empty) Then
-                        ' Delete only marks the row. The AcceptChanges below removes it.
+                        ' Delete marks the row, or removes at once a row added since the last accept,
+                        ' so the loop runs from the end. The AcceptChanges below removes marked rows.
                         m_ZaiShiwakeErrCheckData.M_ZaiShiwakeErrCheck(count).Delete()
 
                     End If
