@@ -460,7 +460,7 @@ Partial Public Class frmZaiKcShiwakeErrorSearchPatternSettei
         Dim filter2 As String = "KbnNameID = " & KazeiMatchKbn
         Dim filter3 As String = "KbnNameID = " & SeikyuMatchKbn
         Dim filter4 As String = "KbnNameID = " & BumonKariKashiKbn
-        Dim filter5 As String = "KbnNameID = " & KazeiKariKashiKbn
+        Dim filter5 As String = "KbnNameID = " & InputKariKashiKbn
         Dim filter6 As String = "KbnNameID = " & ZeiritsuKariKashiKbn
         Dim filter7 As String = "KbnNameID = " & KazeiKariKashiKbn
         Dim filter8 As String = "KbnNameID = " & SeikyuKariKashiKbn
