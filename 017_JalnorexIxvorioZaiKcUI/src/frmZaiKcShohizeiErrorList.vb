@@ -798,7 +798,12 @@ Partial Public Class frmZaiKcShohizeiErrorList
 
             Dim arrControlList As New List(Of ZaiKcErrorCheckListControl)
 
+            Dim oldControls(pnlErrorCheckArea.Controls.Count - 1) As Control
+            pnlErrorCheckArea.Controls.CopyTo(oldControls, 0)
             pnlErrorCheckArea.Controls.Clear()
+            For Each oldControl As Control In oldControls
+                oldControl.Dispose()
+            Next
 
             Dim kbnNameRow As Fw.Data.ZaiKbnNameInfoData.M_ZaiKbnNameInfoRow
             Dim controlCnt As Integer
@@ -1109,6 +1114,7 @@ Partial Public Class frmZaiKcShohizeiErrorList
         If blnIsModified = True Then
             ' The progress display is shown only when a refresh is needed.
             ShowProgress()
+            Try
 
             '仕訳入力画面用のDataHolderにデータがある場合
             UpdateShohizeiErrorListHolder()
@@ -1126,7 +1132,9 @@ Partial Public Class frmZaiKcShohizeiErrorList
             ' Passing True rebuilds the list even when breakdown data exists, so returning
             ' from journal input never reopens the breakdown.
             Call DisplayShohizeiErrorList(True)
-            CloseProgress()
+            Finally
+                CloseProgress()
+            End Try
         End If
     End Sub
 
