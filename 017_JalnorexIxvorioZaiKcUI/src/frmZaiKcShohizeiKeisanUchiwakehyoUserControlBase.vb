@@ -830,7 +830,7 @@ Public MustInherit Class frmZaiKcShohizeiKeisanUchiwakehyoUserControlBase
     ''' <remarks></remarks>
     Protected Sub SetMeisaiColumnActivate(ByVal columnIndex As Integer, ByVal canActivate As Boolean)
         For i As Integer = 0 To Me.TargetMeisaiSheet.MaxRows - 1
-            Me.TargetMeisaiSheet.SetCellInfo(columnIndex, i, GrapeCity.Win.ElTabelle.CellInfo.Disable, canActivate)
+            Me.TargetMeisaiSheet.SetCellInfo(columnIndex, i, GrapeCity.Win.ElTabelle.CellInfo.Disable, Not canActivate)
         Next
     End Sub
 
