@@ -240,7 +240,7 @@ Partial Public Class frmZaiSpChohyobetsuGenponSettei
             End If
         End If
 
-        If lstInyoKamoku.Name.Equals(Me.ActiveControl.Name) AndAlso keyData = (Keys.Shift Or Keys.Tab) Then
+        If lstInyoKamoku.Name.Equals(Me.ActiveControl.Name) AndAlso keyData = (Keys.Shift Or Keys.Tab) AndAlso 0 < SelectSheet().Rows.Count Then
             ' On Shift+Tab from the list, focus goes to the last row: the last code column if
             ' column 4 is enabled, otherwise column 3.
             If SelectSheet()(4, SelectSheet().Rows.Count - 1).Enabled = True Then
