@@ -574,6 +574,7 @@ L1:                         'DBに反映
 
                     'レコード繰り返し処理
                     Dim rowPosCounter As Integer = 0
+                    Dim isSteppedBack As Boolean = False
                     ' This renumbers the used records of this tab into DisplayGyoRenbanOff,
                     ' counting from 0. Records that share a GyoRenban with the next record get
                     ' the same number. Example: GyoRenban 1, 1, 3, 4 with none marked deleted
@@ -603,21 +604,27 @@ L1:                         'DBに反映
 
                             ' A record marked deleted (KousinKbn 3) gets a display row only
                             ' when it is the only record of its GyoRenban in the tab, whatever
-                            ' its ShiyoKbn. Otherwise it gets no number and the counter does
-                            ' not move.
+                            ' its ShiyoKbn. Otherwise it gets no number, and the counter moves
+                            ' only when it closes a group whose counter was stepped back.
                             If tmpInyoKamokuRows.Length = 1 Then
                                 inyoKamokuRows(i).Item("DisplayGyoRenbanOff") = rowPosCounter
                                 rowPosCounter += 1
+                            ElseIf isSteppedBack AndAlso (i = inyoKamokuRows.Length() - 1 OrElse
+                               inyoKamokuRows(i).GyoRenban <> inyoKamokuRows(i + 1).GyoRenban) Then
+                                rowPosCounter += 1
+                                isSteppedBack = False
                             End If
                         Else
                             inyoKamokuRows(i).Item("DisplayGyoRenbanOff") = rowPosCounter
                             rowPosCounter += 1
+                            isSteppedBack = False
                             ' Stepping back makes the next record reuse this number. Only
                             ' neighbours are compared, so this depends on the GyoRenban ASC
                             ' order of the fetch.
                             If i <> inyoKamokuRows.Length() - 1 AndAlso
                                inyoKamokuRows(i).GyoRenban = inyoKamokuRows(i + 1).GyoRenban Then
                                 rowPosCounter -= 1
+                                isSteppedBack = True
                             End If
                         End If
                     Next
