@@ -1084,10 +1084,10 @@ Partial Public Class frmZaiSpChushutsuKomokuSettei
             EntityPatternMeisai.PatternID = patternId
             EntityPatternMeisai.ExportKomokuID = exportKomokuID
             EntityPatternMeisai.ExportKomokuName = exportKomokuName
-            ' DisplayOrder comes from the sheet row position, not a running count. Items in
-            ' rows 0 and 2 with a blank row 1 get DisplayOrder 1 and 3. On reload they are
+            ' DisplayOrder comes from a running count of non-empty rows. Items in
+            ' rows 0 and 2 with a blank row 1 get DisplayOrder 1 and 2. On reload they are
             ' sorted by DisplayOrder and placed in consecutive rows.
-            EntityPatternMeisai.DisplayOrder = iRow + 1
+            EntityPatternMeisai.DisplayOrder = sort
             Me.KomokuSetteiData.PatternMeisai.C_ZaiShiwakeDataExportPatternMeisai.AddC_ZaiShiwakeDataExportPatternMeisaiRow(EntityPatternMeisai)
             Me.KomokuSetteiData.PatternMeisai.C_ZaiShiwakeDataExportPatternMeisai.AcceptChanges()
         Next
