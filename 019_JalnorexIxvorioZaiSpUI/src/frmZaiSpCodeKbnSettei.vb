@@ -321,9 +321,9 @@ Partial Public Class frmZaiSpCodeKbnSettei
 
         If txtKamokuCodeTo.Equals(String.Empty) AndAlso _
            Not txtHojoCodeTo.Equals(String.Empty) Then
-            txtKanjoKamokuFrom.SetError()
+            txtKanjoKamokuTo.SetError()
             UIUtil.ShowMessage(UserContext, MessageZaiErrKamokuCode, "", "", "", "", "", "")
-            txtKanjoKamokuFrom.Focus()
+            txtKanjoKamokuTo.Focus()
             Return False
         End If
 
