@@ -95,7 +95,7 @@ Partial Public Class frmZaiSpCreateKamokuGenpon
 				'クリア処理
 				ClearInyoMoto()
 				Me.txtKomonsakiNumber.ClearError()
-			Else
+			ElseIf Not Me.isKomonsakiScreenSelect Then
 				' DisplayText uses the "00000" display format, so an entry of 42 is looked up as
 				' "00042". Passing 0 selects the search by client number.
 				Me.EditInyoMotoInfo(Me.txtKomonsakiNumber.DisplayText, 0)
@@ -231,7 +231,7 @@ Partial Public Class frmZaiSpCreateKamokuGenpon
 	''' <remarks></remarks>
 	Private Function CreateKamokuTaikeiGenpon() As Boolean
 		'Validateチェック
-		If txtKomonsakiNumber.Text = Nothing OrElse txtKomonsakiNumber.Text.Equals(String.Empty) Then
+		If txtKomonsakiNumber.Text = Nothing OrElse txtKomonsakiNumber.Text.Equals(String.Empty) OrElse Me.selectKomonsakiNaibuID = 0 Then
 			Me.txtKomonsakiNumber.SetError()
 			UIUtil.ShowMessage(Me.UserContext, "Zai_Err_KomonsakiNoInput", "", "", "", "", "", "")
 			Me.txtKomonsakiNumber.Focus()
