@@ -620,7 +620,7 @@ Public Class frmZaiSpExchangeKamokuYoso
         ' account rolling up into any of those rows. Example: the source is under summary 10,
         ' whose parent is 100, and summaries 10, 11 and 12 sit under 100. The account filter
         ' becomes ShukeisakiNaibuID = 10 OR ShukeisakiNaibuID = 11 OR ShukeisakiNaibuID = 12. If
-        ' no summary row matches the first filter, gokeiKamokuDataRow(0) throws.
+        ' no summary row matches the first filter, the target list is left empty.
         Dim gokeiKamokuDataRow As Zai.Fw.Data.ZaiGokeiKamokuData.M_ZaiGokeiKamokuRow()
         Dim kanjoKamokuDataRow As Zai.Fw.Data.ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow()
 
@@ -638,12 +638,14 @@ Public Class frmZaiSpExchangeKamokuYoso
         gokeiKamokuDataRow = DirectCast(GokeiKamokuData.M_ZaiGokeiKamoku.Select(SelectFilter), Zai.Fw.Data.ZaiGokeiKamokuData.M_ZaiGokeiKamokuRow())
 
         '出力側勘定科目に表示するデータを絞り込む条件を作成する
-        SelectFilter = _
-            String.Format( _
-                "ShukeisakiNaibuID = {0}", _
-                gokeiKamokuDataRow(0).ShukeisakiNaibuID)
-        '合計科目を検索する
-        gokeiKamokuDataRow = DirectCast(GokeiKamokuData.M_ZaiGokeiKamoku.Select(SelectFilter), Zai.Fw.Data.ZaiGokeiKamokuData.M_ZaiGokeiKamokuRow())
+        If gokeiKamokuDataRow.Length > 0 Then
+            SelectFilter = _
+                String.Format( _
+                    "ShukeisakiNaibuID = {0}", _
+                    gokeiKamokuDataRow(0).ShukeisakiNaibuID)
+            '合計科目を検索する
+            gokeiKamokuDataRow = DirectCast(GokeiKamokuData.M_ZaiGokeiKamoku.Select(SelectFilter), Zai.Fw.Data.ZaiGokeiKamokuData.M_ZaiGokeiKamokuRow())
+        End If
 
         '入力側科目の属する合計科目と同じグループの合計科目に該当する勘定科目検索条件を作成する
         If gokeiKamokuDataRow.Length > 0 Then
