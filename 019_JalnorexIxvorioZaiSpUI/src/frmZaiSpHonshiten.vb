@@ -760,6 +760,8 @@ Public Class frmZaiSpHonshiten
 
         Me.shtShiwakeListTotal.Redraw = True
 
+        tempShiwakeListTotal.Dispose()
+
     End Sub
 
     ''' <summary>
