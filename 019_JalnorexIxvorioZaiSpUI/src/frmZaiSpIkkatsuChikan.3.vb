@@ -528,11 +528,17 @@ Partial Public Class frmZaiSpIkkatsuChikan
                 Next
             Else
 
-                ' With neither To field filled, each entry is checked with its own calendar month
-                ' and day.
+                ' With neither To field filled, each entry is checked with its own month and
+                ' day; closing-class rows use month 13.
                 For Each row As CZaiShiwakeSearchKekkaInfoData.C_ZaiShiwakeSearchKekkaInfoRow In chikanTaishoDenpyo.C_ZaiShiwakeSearchKekkaInfo.Rows
+                    Dim month As Integer
+                    If row.KessanKbn.Equals("2") Then
+                        month = KessanTsuki
+                    Else
+                        month = row.DenpyoDate.Month
+                    End If
                     If tsukisuCalcLogicGW.IsKakuteiGappiDBLess(UserContext, KiKbn, _
-                        row.DenpyoDate.Month, row.DenpyoDate.Day, shiwakeKaishiTsuki, KakuteiTsukiData) Then
+                        month, row.DenpyoDate.Day, shiwakeKaishiTsuki, KakuteiTsukiData) Then
                         isError = True
                         Exit For
                     End If
