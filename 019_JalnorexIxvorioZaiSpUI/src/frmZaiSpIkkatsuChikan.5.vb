@@ -234,7 +234,7 @@ Partial Public Class frmZaiSpIkkatsuChikan
                     UIUtil.ShowMessage(UserContext, "Zai_Err_OccupyShiwakeTsuki")
                     ' tsukiDBless is still False here, so the Finally block sends no release for
                     ' this attempt.
-                    Return True
+                    Return False
                 End If
                 ' Set only after the months were taken, so Finally releases them only in that
                 ' case.
