@@ -267,6 +267,7 @@ Public Class frmZaiSpKamokuTaikeiHenko
             Me.Close()
 
         Catch ex As Exception
+            CloseProgress()
             UIUtil.ShowErrorMessage("科目体系変更画面：F10KeyDown処理でエラーが発生しました。", ex, MessageBoxButtons.OK, _
                                     MessageBoxIcon.Error, False)
             ' An error during the change also closes the screen, whatever step it stopped at.
