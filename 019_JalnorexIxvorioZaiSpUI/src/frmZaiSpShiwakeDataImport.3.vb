@@ -225,6 +225,7 @@ Partial Public Class frmZaiSpShiwakeDataImport
             Next
 
             Dim InvokeData(9) As IAsyncResult
+            Dim invokeDelegates(9) As ImportShiwakeData_Delegete
             ' 読み込む行の範囲を管理するための変数
             ' 10分割
             Dim hasEndLine As Integer = CInt(Math.RoundUp(CDec(rowCount) / 10, 0))
@@ -242,13 +243,16 @@ Partial Public Class frmZaiSpShiwakeDataImport
                 End If
                 Dim ImportShiwakeDataDeleget As New ImportShiwakeData_Delegete(AddressOf ImportShiwakeData_Loop)
                 InvokeData(i) = ImportShiwakeDataDeleget.BeginInvoke(hasStartLine, nextEndLine, dataCsvResult, multiThreadShiwakeDenpyoDataTable(i), Nothing, Nothing)
+                invokeDelegates(i) = ImportShiwakeDataDeleget
                 ' 開始行と終了行を調整
                 hasStartLine = nextEndLine
                 nextEndLine = nextEndLine + hasEndLine
             Next
 
-            For Each asynResult As IAsyncResult In InvokeData
-                asynResult.AsyncWaitHandle.WaitOne()
+            For i As Integer = 0 To 9
+                InvokeData(i).AsyncWaitHandle.WaitOne()
+                invokeDelegates(i).EndInvoke(multiThreadShiwakeDenpyoDataTable(i), InvokeData(i))
+                InvokeData(i).AsyncWaitHandle.Close()
             Next
 
             ' Merging in worker order keeps the rows in CSV order after row 1, which was added
