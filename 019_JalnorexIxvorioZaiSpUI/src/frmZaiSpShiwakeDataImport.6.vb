@@ -336,7 +336,7 @@ Partial Public Class frmZaiSpShiwakeDataImport
                         (kazeikbnName.Equals("非")) Then
                         ' In the other modes the non-taxable kinds print only the kind number,
                         ' right-aligned in five characters, e.g. kind 3 gives "    3".
-                        rowImport.KariShohizeiKbnNameJodan = kazeikbnRow(0).KazeiKbn.ToString.PadLeft(5)
+                        rowImport.KariShohizeiKbnNameJodan = If(0 < kazeikbnRow.Length, kazeikbnRow(0).KazeiKbn.ToString.PadLeft(5), String.Empty)
                     Else
                         rowImport.KariShohizeiKbnNameJodan = String.Format("{0} {1}", shohizeikbnName, kazeikbnRow(0).KazeiKbn.ToString.PadLeft(2))
                     End If
@@ -389,6 +389,8 @@ Partial Public Class frmZaiSpShiwakeDataImport
             End If
 
             '貸方
+            shohizeikbnName = String.Empty
+            kazeikbnName = String.Empty
             '消費税の名称を取得
             kbnNameItemRow = m_ShiwakeDataImportResultData.ZaiKbnNameInfo.M_ZaiKbnNameInfo.Select(String.Format("KbnNameID = {0} AND KbnNameItemID = '{1}'", 1, errorShohizeiData(4)))
             If 0 < kbnNameItemRow.Length Then
@@ -423,7 +425,7 @@ Partial Public Class frmZaiSpShiwakeDataImport
                         (kazeikbnName.Equals("輸")) OrElse _
                     (kazeikbnName.Equals("ヒ")) OrElse _
                     (kazeikbnName.Equals("非")) Then
-                        rowImport.KashiShohizeiKbnNameJodan = kazeikbnRow(0).KazeiKbn.ToString.PadLeft(5)
+                        rowImport.KashiShohizeiKbnNameJodan = If(0 < kazeikbnRow.Length, kazeikbnRow(0).KazeiKbn.ToString.PadLeft(5), String.Empty)
                     Else
                         rowImport.KashiShohizeiKbnNameJodan = String.Format("{0} {1}", shohizeikbnName, kazeikbnRow(0).KazeiKbn.ToString.PadLeft(2))
                     End If
