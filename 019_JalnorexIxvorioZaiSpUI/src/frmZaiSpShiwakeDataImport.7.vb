@@ -92,7 +92,7 @@ Partial Public Class frmZaiSpShiwakeDataImport
         ' seikyu kbn is not used: "1" is set when the class in slot 2 has it on, "2" when it has
         ' it off. If they agree, or the default class is not found, the default seikyu kbn is
         ' copied.
-        If errorShohizeiData(3).Equals(String.Empty) AndAlso kazeiRows.Length > 0 Then
+        If errorShohizeiData(3).Equals(String.Empty) AndAlso kazeiRows.Length > 0 AndAlso dataShohizeiKbnOut IsNot Nothing Then
             Dim kariDefaultRows() As ZaiKazeiKbnData.M_ZaiKazeiKbnRow = _
                 CType(m_ShiwakeDataImportResultData.ZaiKazeiKbn.M_ZaiKazeiKbn.Select(String.Format("KazeiKbn = {0}", _
                                                                                     dataShohizeiKbnOut.KariKazeiKbn)), _
@@ -137,7 +137,7 @@ Partial Public Class frmZaiSpShiwakeDataImport
         End If
         ' Mirrors the debit rule: "1" or "2" when the classes in slot 6 and the default disagree
         ' on SeikyuYukoKbn, otherwise the default credit seikyu kbn.
-        If errorShohizeiData(7).Equals(String.Empty) AndAlso kazeiRows.Length > 0 Then
+        If errorShohizeiData(7).Equals(String.Empty) AndAlso kazeiRows.Length > 0 AndAlso dataShohizeiKbnOut IsNot Nothing Then
             Dim kashiDefaultRows() As ZaiKazeiKbnData.M_ZaiKazeiKbnRow = _
                 CType(m_ShiwakeDataImportResultData.ZaiKazeiKbn.M_ZaiKazeiKbn.Select(String.Format("KazeiKbn = {0}", _
                                                                                     dataShohizeiKbnOut.KashiKazeiKbn)), _
@@ -292,26 +292,26 @@ Partial Public Class frmZaiSpShiwakeDataImport
             m_ShiwakeDataImportResultData.CmmKomonsakiInfo.M_CmmKomonsakiInfo(0).JigyobunruiKbn = False) Then
             '　外税で借方の消費税区分が課税売上割合の場合
             If (11 <= rowShiwake.KariKazeiKbn AndAlso rowShiwake.KariKazeiKbn <= 15) OrElse _
-                (rowShiwake.KariKazeiKbn = 16 AndAlso rowShiwake.DenpyoDate >= #4/1/2015#) Then
+                (rowShiwake.KariKazeiKbn = 16 AndAlso Not rowShiwake.IsDenpyoDateNull AndAlso rowShiwake.DenpyoDate >= #4/1/2015#) Then
                 '   課税区分を10なし　外税に変換
                 rowShiwake.KariKazeiKbn = 10
 
                 '　内税で借方の消費税区分が課税売上割合の場合（ただし混在は除く）
             ElseIf (21 <= rowShiwake.KariKazeiKbn AndAlso rowShiwake.KariKazeiKbn <= TaikanoHenkan5KazeiKbn) OrElse _
-                    rowShiwake.KariKazeiKbn = TaikanoHenkan6KazeiKbn AndAlso rowShiwake.DenpyoDate >= #4/1/2015# Then
+                    rowShiwake.KariKazeiKbn = TaikanoHenkan6KazeiKbn AndAlso Not rowShiwake.IsDenpyoDateNull AndAlso rowShiwake.DenpyoDate >= #4/1/2015# Then
                 '   課税区分を20なし　内税に変換
                 rowShiwake.KariKazeiKbn = 20
             End If
 
             '　外税で貸方の消費税区分が課税売上割合の場合
             If (11 <= rowShiwake.KashiKazeiKbn AndAlso rowShiwake.KashiKazeiKbn <= 15) OrElse _
-                (rowShiwake.KashiKazeiKbn = 16 AndAlso rowShiwake.DenpyoDate >= #4/1/2015#) Then
+                (rowShiwake.KashiKazeiKbn = 16 AndAlso Not rowShiwake.IsDenpyoDateNull AndAlso rowShiwake.DenpyoDate >= #4/1/2015#) Then
                 '   課税区分を10なし　外税に変換
                 rowShiwake.KashiKazeiKbn = 10
 
                 '　内税で貸方の消費税区分が課税売上割合の場合（ただし混在は除く）
             ElseIf (21 <= rowShiwake.KashiKazeiKbn AndAlso rowShiwake.KashiKazeiKbn <= TaikanoHenkan5KazeiKbn) OrElse _
-                    rowShiwake.KashiKazeiKbn = TaikanoHenkan6KazeiKbn AndAlso rowShiwake.DenpyoDate >= #4/1/2015# Then
+                    rowShiwake.KashiKazeiKbn = TaikanoHenkan6KazeiKbn AndAlso Not rowShiwake.IsDenpyoDateNull AndAlso rowShiwake.DenpyoDate >= #4/1/2015# Then
                 '   課税区分を20なし　内税に変換
                 rowShiwake.KashiKazeiKbn = 20
             End If
