@@ -337,9 +337,9 @@ Partial Public Class frmZaiSpShiwakeDataImport
                                                       As ZaiHojoKamokuData
 
         Dim rowDataSet As New ZaiHojoKamokuData
-        ' The escaped code is compared with the stored HojoCode as it is. A code containing '
-        ' matches only a stored value with the quote doubled.
-        Dim replacedHojoCode As String = ReplaceEsc(hojoCode)
+        ' The code is compared with the stored HojoCode as it is. A code containing '
+        ' matches a stored value with the same quote.
+        Dim replacedHojoCode As String = hojoCode
 
         ' The query is deferred and runs in the loop below.
         Dim selectRow As IEnumerable(Of ZaiHojoKamokuData.M_ZaiHojoKamokuRow) = From
@@ -366,8 +366,8 @@ Partial Public Class frmZaiSpShiwakeDataImport
     Private Function GetBumonData(ByVal bumonCode As String) As CmmZaiKomonsakiBumonInfoData
 
         Dim rowDataSet As New CmmZaiKomonsakiBumonInfoData
-        ' The same quote doubling applies as for sub-accounts.
-        Dim replacedBumonCode As String = ReplaceEsc(bumonCode)
+        ' The code is compared as it is, the same as for sub-accounts.
+        Dim replacedBumonCode As String = bumonCode
 
         ' Departments are matched by code alone, across the whole cached table.
         Dim selectRow As IEnumerable(Of CmmZaiKomonsakiBumonInfoData.M_CmmZaiKomonsakiBumonInfoRow) _
