@@ -751,9 +751,11 @@ Public Class frmZaiSpShiwakeJishoZeiritsuChikanSelect
                 dgdShiwakeJisho(dataPos).BackColor = Me.NotOverWriteBackColor
             End If
         Else
-            ' Does nothing when the row is already in the wanted state. This lets F2 and
+            ' Does nothing when the row is already in the wanted state, except for the active
+            ' check cell, which the grid may already hold. This lets F2 and
             ' CellNotify pass rows that need no change.
-            If CBool(dgdShiwakeJisho(mRow, ColIndex.Check, 1).Value) = checked Then Exit Sub
+            If CBool(dgdShiwakeJisho(mRow, ColIndex.Check, 1).Value) = checked AndAlso _
+                Not (dgdShiwakeJisho.ActivePosition.MRow = mRow AndAlso dgdShiwakeJisho.ActivePosition.Column = ColIndex.Check) Then Exit Sub
 
             dgdShiwakeJisho(mRow, ColIndex.Check, 1).Value = checked
 
@@ -827,7 +829,7 @@ Public Class frmZaiSpShiwakeJishoZeiritsuChikanSelect
                             gap = gap - 3
                             newBottom = newBottom + 1
                         End If
-                        dgdShiwakeJisho.TopLeft = New MPosition(newBottom, 3, gap)
+                        dgdShiwakeJisho.TopLeft = New MPosition(newBottom, 0, gap)
                     End If
                 End If
             End If
