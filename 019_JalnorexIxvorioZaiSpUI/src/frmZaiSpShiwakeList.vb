@@ -553,6 +553,7 @@ Public Class frmZaiSpShiwakeList
     ''' 仕訳伝票一覧スクロールバーのValueChanged
     ''' </summary>
     Private Sub vsbShiwakeIchiran_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles vsbShiwakeIchiran.ValueChanged
+        Dim wasRedraw As Boolean = dgdShiwakeDenpyo.Redraw
         Try
             '画面初回起動時の場合，return
             If m_mRowSheetSizeChanged Then
@@ -570,7 +571,7 @@ Public Class frmZaiSpShiwakeList
         Catch ex As Exception
             UIUtil.ShowErrorMessage("仕訳伝票一覧スクロール時に例外が発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Error, False)
         Finally
-            If Not dgdShiwakeDenpyo.Redraw Then
+            If wasRedraw AndAlso Not dgdShiwakeDenpyo.Redraw Then
                 dgdShiwakeDenpyo.Redraw = True
             End If
         End Try
