@@ -376,6 +376,41 @@ Public Class PMsPage01JobTests
     End Sub
 
     ''' <summary>
+    ''' 01-34 キー摘要 with the cursor moving down the columns (縦移動): K1 typed in the key list with Enter takes the focus
+    ''' into the 摘要 list, where TEKI1 typed with Enter moves the cursor down to the next row of the same column.
+    ''' </summary>
+    <Fact>
+    Public Sub KeySummaryEnterGoesDownWhenTheCursorMovesByColumn()
+        Dim at As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            job.Run("mnuMsTekiyoInput", Sub(screen)
+                                            Dim tree = DirectCast(screen.Controls.Find("treBase", True).Single(), TreeView)
+                                            tree.SelectedNode = tree.Nodes(0).Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = "キー摘要登録・訂正")
+                                            Application.DoEvents()
+                                            Dim list = DirectCast(screen.Controls.Find("shtTekiyoKey", True).Single(), JalnorexSheetEx)
+                                            Dim page As Control = list.Parent
+                                            While page.GetType().Name <> "frmZaiMsKeyTekiyoInput"
+                                                page = page.Parent
+                                            End While
+                                            DirectCast(page.Controls.Find("optCursorIdoSettei1", True).Single(), RadioButton).Checked = True
+                                            Application.DoEvents()
+                                            list.Focus()
+                                            BMenuJob.Click(list, 0, 0)
+                                            KeyIn(screen, "K1~")
+                                            KeyIn(screen, "TEKI1~")
+                                            Dim details = DirectCast(page.Controls.Find("shtTekiyoKeyMeisai", True).Single(), JalnorexSheetEx)
+                                            at = details.ActivePosition.Column & "," & details.ActivePosition.Row
+                                        End Sub)
+        Finally
+            Exec("DELETE FROM M_ZaiTekiyoKeyMeisai WHERE JimushoID = '0001' AND NaibuID = 1 AND Tekiyo = 'TEKI1'")
+            Exec("DELETE FROM M_ZaiTekiyoKey WHERE JimushoID = '0001' AND NaibuID = 1 AND KeyTekiyoKey = 'K1'")
+        End Try
+        Assert.Empty(job.Errors)
+        Assert.Equal("0,1", at)
+    End Sub
+
+    ''' <summary>
     ''' 01-34 出力指示 (F9), its account range typed reversed (611 ~ 111), 印刷 (F9): refused with words for a range whose
     ''' 至 is before its 自.
     ''' </summary>
