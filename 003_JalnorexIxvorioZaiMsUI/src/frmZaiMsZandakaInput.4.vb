@@ -138,6 +138,7 @@ Partial Public Class frmZaiMsZandakaInput
 			Me.isExecuting = False
 
 		Catch ex As Exception
+			Me.shtKamokuZandakaRengetsu.Redraw = True
 			UIUtil.ShowErrorMessage("月別シートのセルデータ変更処理で例外が発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
 			' Without this reset, one exception would block every later edit on this sheet.
 			Me.isExecuting = False
