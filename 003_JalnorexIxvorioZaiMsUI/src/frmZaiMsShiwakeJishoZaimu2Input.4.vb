@@ -712,6 +712,7 @@ Partial Public Class frmZaiMsShiwakeJishoZaimu2Input
             '再描画する
             Me.dgdShiwakeJishoMeisai.Redraw = True
         Catch ex As Exception
+            Me.dgdShiwakeJishoMeisai.Redraw = True
             UIUtil.ShowErrorMessage("スプリッターを動かした時に例外が発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
 
         End Try
@@ -899,6 +900,7 @@ Partial Public Class frmZaiMsShiwakeJishoZaimu2Input
             '再描画する
             Me.dgdShiwakeJishoMeisai.Redraw = True
         Catch ex As Exception
+            Me.dgdShiwakeJishoMeisai.Redraw = True
             UIUtil.ShowErrorMessage("画面のサイズが変更された時に例外が発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
 
         End Try
