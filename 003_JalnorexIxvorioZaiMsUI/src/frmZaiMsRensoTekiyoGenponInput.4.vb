@@ -431,7 +431,9 @@ Partial Public Class frmZaiMsRensoTekiyoGenponInput
                                 '連想摘要ボタンにフォーカスを設定
                                 btnAffirmation.Focus()
                             Else
+                                isNoLeaveCell = True
                                 dgdRensoTekiyo.ActivePosition = New MPosition(dtlRow + 1, 0, 0)
+                                isNoLeaveCell = False
                             End If
                         End If
                     End If
