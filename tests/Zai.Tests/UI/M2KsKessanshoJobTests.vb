@@ -196,6 +196,39 @@ Public Class M2KsKessanshoJobTests
     End Sub
 
     ''' <summary>
+    ''' With the cover's title on the right (出力様式 表題位置 右, KessanHyoshiHyodaiPosKbn 1), F9 with A3 chosen prints the cover
+    ''' moved to the right, and the balance sheet after it where it stands with the title on the left (its 資産の部 at x 1.114).
+    ''' </summary>
+    <Fact>
+    Public Sub CoverTitleOnTheRightLeavesTheBalanceSheetInPlace()
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "ReportPrint")
+        Directory.CreateDirectory(dir)
+        Dim before As String() = Directory.GetFiles(dir, "ZaiKsKessanshoOutputEdit-*")
+        Dim job As New BMenuJob(Function(f)
+                                    If f.Name = "frmZaiKsInputShiji" Then
+                                        DirectCast(f.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 3
+                                        DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
+                                        Return True
+                                    End If
+                                    If f.Name = "frmZaiKsOutput" Then
+                                        DirectCast(f.Controls.Find("optOutputSyurui1", True).Single(), RadioButton).Checked = True
+                                        BMenuJob.Press(f, 9)
+                                        f.Close()
+                                        Return True
+                                    End If
+                                    Return False
+                                End Function)
+        ClientSettings.Run({New Object() {"M_ZaiOutputStyle", "KessanHyoshiHyodaiPosKbn", "1"}},
+                           Sub() job.Run("mnuKsKessanshoInput", Sub(screen) BMenuJob.Press(screen, 9)))
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Dim printed As String() = Directory.GetFiles(dir, "ZaiKsKessanshoOutputEdit-*").Except(before).ToArray()
+        Assert.True(printed.Length = 1, "F9 printed " & printed.Length & " files")
+        Dim text As String = File.ReadAllText(printed(0))
+        Assert.Matches(New Regex(" Title: 決\s+算\s+報\s+告\s+書\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex("^\s*\[y=\s*[0-9.]+ x=\s*1\.114 [^\]]*\] TextBox Title: 資\s+産\s+の\s+部\r?$", RegexOptions.Multiline), text)
+    End Sub
+
+    ''' <summary>
     ''' The output dialog's F6 出力様式 opens the style screen on its page 決算書出力様式設定 with the seeded choices
     ''' (現金・預金 科目別, 固定資産 一括間接控除法, 減損 しない, 注記 別紙で作成しない), no error; F12 closes it.
     ''' </summary>
