@@ -96,7 +96,7 @@ Public Class ZaiKsCSVKessanshoOutputUILogic
                     Else
                         Dim errorContents As String
                         If result.ErrorID = ZaiKsCSVKessanshoReaderResultData.ErrID.FileUsableChr Then
-                            errorContents = "＜使用不可文字＞" & vbCrLf & String.Join(" ", result.ErrorUunusableChr.Distinct.Select(Function(x) x.ToString).ToArray).Replace(vbTab, "0x09").Replace(vbCr, "0x13").Replace(vbLf, "0x10")
+                            errorContents = "＜使用不可文字＞" & vbCrLf & String.Join(" ", result.ErrorUunusableChr.Distinct.Select(Function(x) x.ToString).ToArray).Replace(vbTab, "0x09").Replace(vbCr, "0x0D").Replace(vbLf, "0x0A")
                         ElseIf result.ErrorRowIndex = 0 Then
                             ' When no row number is given, only the file name is shown. Otherwise
                             ' the row number is appended.
