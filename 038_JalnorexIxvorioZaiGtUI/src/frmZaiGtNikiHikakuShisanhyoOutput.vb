@@ -275,7 +275,7 @@ Partial Public Class frmZaiGtNikiHikakuShisanhyoOutput
                     ' The name is padded with spaces to 16 units as counted by LenB, so the
                     ' columns line up in the message. For example, a name with LenB 10 gets 6
                     ' trailing spaces.
-                    msg.AppendFormat("{0}{1}:{2}{3}", s, row.KamokuCodeChar, row.KamokuHyojiName, Space(16 - ZaiFwUIUtil.LenB(row.KamokuHyojiName)))
+                    msg.AppendFormat("{0}{1}:{2}{3}", s, row.KamokuCodeChar, row.KamokuHyojiName, Space(Math.Max(0, 16 - ZaiFwUIUtil.LenB(row.KamokuHyojiName))))
 
 
                     i = i + 1
