@@ -336,12 +336,11 @@ Partial Public Class frmZaiGtShisanhyoOutput
                     End If
                 End If
                 ' Pads each name to 16 bytes as measured by LenB so the columns line up. A name
-                ' wider than 16 makes the count negative, and Space rejects a negative count with
-                ' an exception.
+                ' wider than 16 gets no padding.
                 Msg.AppendFormat("{0}{1}:{2}{3}", conMark, _
                                                           funRow.KamokuCodeChar, _
                                                           funRow.KamokuHyojiName, _
-                                                          Space(16 - ZaiFwUIUtil.LenB(funRow.KamokuHyojiName)))
+                                                          Space(Math.Max(0, 16 - ZaiFwUIUtil.LenB(funRow.KamokuHyojiName))))
                 temp = temp + 1
             Next
             ' The list is shown only when at least one unassigned account exists.
