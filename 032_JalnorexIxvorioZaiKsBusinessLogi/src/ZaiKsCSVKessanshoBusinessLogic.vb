@@ -127,7 +127,7 @@ Public Class ZaiKsCSVKessanshoBusinessLogic
             tran.Commit()
 
         Catch ex As Exception
-            tran.Rollback()
+            If tran IsNot Nothing Then tran.Rollback()
             ' The exception is rethrown, so 0 is returned only after a successful commit.
             Throw
         Finally
