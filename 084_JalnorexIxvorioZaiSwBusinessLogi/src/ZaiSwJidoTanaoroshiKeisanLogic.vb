@@ -797,7 +797,9 @@ Public Class ZaiSwJidoTanaoroshiKeisanLogic
         Catch ex As Exception
             ' Any failure undoes the insert or update together with its history row, and the
             ' exception is rethrown to the caller.
-            trans.Rollback()
+            If Not trans Is Nothing Then
+                trans.Rollback()
+            End If
             Throw
         Finally
             If Not trans Is Nothing Then
