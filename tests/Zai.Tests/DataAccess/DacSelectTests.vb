@@ -17,7 +17,6 @@ Public Class DacSelectTests
     ''' <summary>DAC methods known not to run yet, each with the reason ("Assembly Type.Method: reason").</summary>
     Private Shared ReadOnly KnownGaps As String() = {
         "Zai.Fw.DataAccess ZaiKamokuTaikeiDac.SelectGenponInfo: takes the table name from its caller; a plain empty one makes no statement",
-        "Zai.Fw.DataAccess ZaiKessanshoChukiShoGenponDac.SelectInfo: its SQL names @ItemKbn but the method adds no such parameter (fails on SQL Server too)",
         "Zai.Fw2.DataAccess ZaiFw2VMotochoShiwakeDenpyoDac.SelectInfoFw2SearchMotocho: takes a WHERE condition from its caller; a plain empty one makes no statement"
     }
 
