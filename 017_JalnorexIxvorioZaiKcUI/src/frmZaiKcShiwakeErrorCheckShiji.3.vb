@@ -483,6 +483,7 @@ Partial Public Class frmZaiKcShiwakeErrorCheckShiji
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("出力月（至）からチェック期間（至）を算出でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            Return Date.Parse("1900/01/01")
         End Try
 
     End Function
@@ -663,6 +664,7 @@ Partial Public Class frmZaiKcShiwakeErrorCheckShiji
             End If
         Catch ex As Exception
             UIUtil.ShowErrorMessage("日付チェックでエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            Return True
         End Try
 
     End Function
