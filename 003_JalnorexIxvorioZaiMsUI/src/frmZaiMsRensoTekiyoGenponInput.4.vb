@@ -304,12 +304,16 @@ Partial Public Class frmZaiMsRensoTekiyoGenponInput
             End If
 
             ' A row whose input category is 税外 skips ahead when SetInPutKbnZeigai returns True. A
-            ' forward horizontal move goes to column 0 of the next row, and a backward fixed move
-            ' goes back to column 2.
+            ' forward horizontal move goes to column 0 of the next row (the confirm button after the
+            ' last row), and a backward fixed move goes back to column 2.
             If dgdRensoTekiyo.ActivePosition.Column = 4 AndAlso dgdRensoTekiyo(dtlRow, 4, 0).Text.Equals(InputKbnZeiGai) Then
                 If SetInPutKbnZeigai(dtlRow, column) Then
                     If MoveStatus.HorPositiveMove.Equals(e.MoveStatus) Then
-                        e.NewPosition = New MPosition(dtlRow + 1, 0, 0)
+                        If dtlRow = dgdRensoTekiyo.MaxMRows - 1 Then
+                            btnAffirmation.Focus()
+                        Else
+                            e.NewPosition = New MPosition(dtlRow + 1, 0, 0)
+                        End If
                     ElseIf MoveStatus.NegativeFixed.Equals(e.MoveStatus) Then
                         e.NewPosition = New MPosition(dtlRow, 2, 0)
                     End If
