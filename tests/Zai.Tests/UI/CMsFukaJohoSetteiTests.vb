@@ -72,4 +72,28 @@ Public Class CMsFukaJohoSetteiTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' With the account breakdown chosen and nothing created yet, closing asks to create the additional information;
+    ''' answered No, the screen stays open and still holds its lock (its row of T_FwkExclusion) while it does.
+    ''' </summary>
+    <Fact>
+    Public Sub CloseAnsweredNoKeepsTheScreenAndItsLock()
+        Dim stillOpen As Boolean = False, held As Integer = -1, kept As Integer = -2
+        Dim locks As Func(Of Integer) = Function() CInt(Db.Scalar("SELECT COUNT(*) FROM T_FwkExclusion WHERE JimushoID = '0001' AND NaibuID = 1"))
+        Dim job As New BMenuJob(Function(f) Not TypeOf f Is Jalnorex.Ixvorio.Framework.UI.FormBase AndAlso BMenuJob.No(f))
+        job.Run("mnuMsFukaJohoSettei", Sub(frm)
+                                           held = locks()
+                                           DirectCast(frm.Controls.Find("optKamokuUchiwakeInfoKbn1", True)(0), RadioButton).Checked = True
+                                           frm.Close()
+                                           Application.DoEvents()
+                                           stillOpen = Not frm.IsDisposed AndAlso frm.Visible
+                                           kept = locks()
+                                       End Sub)
+        Assert.Empty(job.Errors)
+        Assert.True(job.Messages.Any(Function(m) m.Contains("付加情報を作成します。")), "the close asked nothing: " & String.Join(" | ", job.Messages))
+        Assert.True(stillOpen, "the screen closed")
+        Assert.True(held > 0, "the screen took no lock")
+        Assert.Equal(held, kept)
+    End Sub
+
 End Class
