@@ -945,7 +945,7 @@ Public Class ZaiKsCSVKessanshoOutputUILogic
                         ' code column always uses keyName without the table number.
                         Dim valueKey As String = String.Format("{0}{1}", keyName, If(table = 1, "", "_" & table.ToString))
                         If nameData.ContainsKey(keyName) Then
-                            csv.AppendFormat("{1},{2},{3},{4},{5}{0}", vbCrLf, If(nameData.ContainsKey(keyName), CSVValueDoubleQuoteSupplement(nameData(keyName)), ""), If(valueData.ContainsKey(valueKey), If(TypeStr <> "T", CSVValueDoubleQuoteSupplement(valueData(valueKey).Replace(vbLf, vbCrLf)), ""), ""), TypeStr, branch, keyName)
+                            csv.AppendFormat("{1},{2},{3},{4},{5}{0}", vbCrLf, CSVValueDoubleQuoteSupplement(nameData(keyName)), If(valueData.ContainsKey(valueKey), If(TypeStr <> "T", CSVValueDoubleQuoteSupplement(valueData(valueKey).Replace(vbLf, vbCrLf)), ""), ""), TypeStr, branch, keyName)
                         End If
                     Next
                 Next

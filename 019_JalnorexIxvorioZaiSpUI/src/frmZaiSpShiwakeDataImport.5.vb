@@ -469,11 +469,7 @@ Partial Public Class frmZaiSpShiwakeDataImport
                             ' digits. "-99999999999" (12 characters) passes, while "100000000000"
                             ' (12 characters) fails.
                             Dim shohizeigakuMax As Integer = Len(errorImportData(i))
-                            If shohizeigakuMax < 13 AndAlso CDec(errorImportData(i)) < 0 Then
-                                If shohizeigakuMax >= 13 Then
-                                    Return "Zai_Err_DenpyoKingaku"
-                                End If
-                            ElseIf shohizeigakuMax >= 12 Then
+                            If shohizeigakuMax >= 13 OrElse (shohizeigakuMax = 12 AndAlso CDec(errorImportData(i)) >= 0) Then
                                 Return "Zai_Err_DenpyoKingaku"
                             End If
                         End If
