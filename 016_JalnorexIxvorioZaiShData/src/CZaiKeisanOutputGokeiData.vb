@@ -926,7 +926,7 @@ Public Class CZaiKeisanOutputGokeiData
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
             Dim ds As CZaiKeisanOutputGokeiData = New CZaiKeisanOutputGokeiData()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
-            any1.Namespace = Global.System.Xml.Schema.XmlSchema.Namespace
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             any1.MinOccurs = New Decimal(0)
             ' A MaxOccurs of Decimal.MaxValue is how XmlSchemaParticle represents "unbounded", so
             ' any number of leading elements are accepted.
