@@ -7,6 +7,16 @@ Friend Module UiThread
 
     Friend ReadOnly Common As New MenuJobTests.MenuThread()
 
+    ''' <summary>
+    ''' At the end of the run xunit unloads the tests' domain, and Mono then aborts its threads and finalizes every object
+    ''' left in it: this thread, never ended, was still running its forms then, and a host crashed there after all its
+    ''' tests passed ("double free or corruption (out)", stop 92). The thread is ended first, as the menu test's own one
+    ''' is at the end of its class.
+    ''' </summary>
+    Sub New()
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub(sender, e) Common.Dispose()
+    End Sub
+
     ''' <summary>Runs the body on the shared UI thread and fails the test with what went wrong there.</summary>
     Friend Sub Run(ByVal body As Action)
         Dim failure As String = Common.Run(Function()

@@ -316,10 +316,13 @@ Public Class MenuJobTests
             Trace.Listeners.Remove(errors)
             If seeded IsNot Nothing Then ClientSettings.Restore(Settings, seeded)
             If uiThread Is Nothing OrElse hung IsNot Nothing Then Return
-            ' Closing the menu frees the office's lock for the next start in the collection.
+            ' Closing the menu frees the office's lock for the next start in the collection. ExitThread closes the thread's
+            ' forms, but Mono posts its quit to the queue of the thread that first opened the display, which in a test
+            ' process is mostly another one: the loop would go on, so the thread is ended here.
             invoker.BeginInvoke(New MethodInvoker(Sub()
                                                       If menu IsNot Nothing AndAlso Not menu.IsDisposed Then menu.Close()
                                                       Application.ExitThread()
+                                                      Thread.CurrentThread.Abort()
                                                   End Sub))
             uiThread.Join(TimeSpan.FromSeconds(30))
         End Sub
