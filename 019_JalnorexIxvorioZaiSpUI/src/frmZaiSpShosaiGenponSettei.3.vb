@@ -95,7 +95,7 @@ Partial Public Class frmZaiSpShosaiGenponSettei
                         Me.txtShiteiHyojiNameH.DBValue = .NShiteiHyojiNameH
                     End If
                     If Me.txtShiteiHyojiNameP.Enabled = True Then
-                        Me.txtShiteiHyojiNameP.DBValue = .ShiteiHyojiNameP
+                        Me.txtShiteiHyojiNameP.DBValue = .NShiteiHyojiNameP
                     End If
                     If Me.txtShiteiHyojiNameM.Enabled = True Then
                         Me.txtShiteiHyojiNameM.DBValue = .NShiteiHyojiNameM
