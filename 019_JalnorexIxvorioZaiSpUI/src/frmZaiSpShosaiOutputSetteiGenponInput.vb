@@ -335,6 +335,8 @@ Public Class frmZaiSpShosaiOutputSetteiGenponInput
             End Select
         End If
 
+        Return MyBase.ProcessDialogKey(keyData)
+
     End Function
 
 #End Region
