@@ -154,6 +154,8 @@ Private Sub frmZaiSpShosaiOutputSetteiInput_Load(ByVal sender As System.Object, 
 
     Catch ex As Exception
         UIUtil.ShowErrorMessage("詳細出力設定登録・訂正画面の初期処理でエラーが発生しました。", ex, Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Hand, False)
+    Finally
+        shtChohyoBetuSetteiInfo.Redraw = True
     End Try
 End Sub
 
@@ -164,13 +166,15 @@ Private Sub frmZaiSpShosaiOutputSetteiInput_Closing(ByVal sender As System.Objec
 
     Try
         '画面からデータを取得
-        ZaiOutputStyle.M_ZaiOutputStyle(0).NShosaiSeizogenkaHyodai = txtShosaiSeizogenkaHyodai.DBValue
-        ' Exactly one of the two options is checked, so the stored code is always FugoMainasu
-        ' or FugoSankaku.
-        If optShosaiFugoKbn0.Checked = True Then
-            ZaiOutputStyle.M_ZaiOutputStyle(0).ShosaiFugoKbn = FugoMainasu
-        Else
-            ZaiOutputStyle.M_ZaiOutputStyle(0).ShosaiFugoKbn = FugoSankaku
+        If ZaiOutputStyle.M_ZaiOutputStyle.Count <> 0 Then
+            ZaiOutputStyle.M_ZaiOutputStyle(0).NShosaiSeizogenkaHyodai = txtShosaiSeizogenkaHyodai.DBValue
+            ' Exactly one of the two options is checked, so the stored code is always FugoMainasu
+            ' or FugoSankaku.
+            If optShosaiFugoKbn0.Checked = True Then
+                ZaiOutputStyle.M_ZaiOutputStyle(0).ShosaiFugoKbn = FugoMainasu
+            Else
+                ZaiOutputStyle.M_ZaiOutputStyle(0).ShosaiFugoKbn = FugoSankaku
+            End If
         End If
 
         'ロジックにデータを渡す
