@@ -55,7 +55,7 @@ Partial Public Class frmZaiSpShosaiSettei
                 ' untouched. Save checks the same Enabled flags, so the enabled state must not
                 ' change between load and save.
                 If txtShiteiHyojiNameH.Enabled Then txtShiteiHyojiNameH.DBValue = ichiran.NShiteiHyojiNameH
-                If txtShiteiHyojiNameP.Enabled Then txtShiteiHyojiNameP.DBValue = ichiran.ShiteiHyojiNameP
+                If txtShiteiHyojiNameP.Enabled Then txtShiteiHyojiNameP.DBValue = ichiran.NShiteiHyojiNameP
                 If txtShiteiHyojiNameM.Enabled Then txtShiteiHyojiNameM.DBValue = ichiran.NShiteiHyojiNameM
         End Select
 
