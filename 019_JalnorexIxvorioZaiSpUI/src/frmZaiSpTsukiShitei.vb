@@ -365,6 +365,7 @@ Partial Public Class frmZaiSpTsukiShitei
             End If
         Catch ex As Exception
             Call UIUtil.ShowErrorMessage("OKボタン押下時に例外が発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            DialogResult = Windows.Forms.DialogResult.None
         Finally
             CloseProgress()
         End Try
