@@ -122,6 +122,8 @@ Public Class frmZaiSpUchiwakeTitleGenponSettei
         Catch ex As Exception
             ' The error is only shown. The form stays open with whatever rows were filled.
             Jalnorex.Ixvorio.Framework.UI.UIUtil.ShowErrorMessage("内訳表題設定(原本)画面の初期処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+        Finally
+            Me.shtUchiwakeTitleSettei.Redraw = True
         End Try
     End Sub
 
