@@ -126,11 +126,13 @@ Imports Jalnorex.Ixvorio.Framework.UI
         Try
             '内訳表題を取得
             For i As Integer = 0 To shtUchiwakeTitleSettei.MaxRows - 1
-                ' Every grid row, MaxRows (9) of them, is written back by the same index, so the
-                ' table must hold at least 9 rows. With fewer, this indexer throws, the catch
-                ' shows the error and SetData is not called.
+                ' Every grid row, MaxRows (9) of them, is read by the same index, except rows with
+                ' UchiwakeNumber 10, which were not shown, so the table must hold at least 9 rows.
+                ' With fewer, this indexer throws, the catch shows the error and SetData is not called.
                 Dim MRow As Zai.Fw.Data.ZaiGokeiUchiwakeData.M_ZaiGokeiUchiwakeRow = ZaiGokeiUchiwake.M_ZaiGokeiUchiwake(i)
-                MRow.NUchiwakeHyodai = shtUchiwakeTitleSettei.GetDBValue(New Position(0, i))
+                If MRow.UchiwakeNumber <> 10 Then
+                    MRow.NUchiwakeHyodai = shtUchiwakeTitleSettei.GetDBValue(New Position(0, i))
+                End If
                 MRow = Nothing
             Next
 
