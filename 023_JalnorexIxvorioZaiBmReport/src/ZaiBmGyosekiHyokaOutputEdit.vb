@@ -249,7 +249,7 @@ Public Class ZaiBmGyosekiHyokaOutputEdit
                                     report.Text("Kigo1Hyoka1(51)", meisaiRow(counter).Kigo1)
                                     report.Text("TogetsuKingaku2Hyoka1(51)", Strings.RSetFormat(meisaiRow(counter).TogetsuKingaku2, "####,###,###", 12, warning))
                                     report.Text("RuikeiKingaku2Hyoka1(51)", Strings.RSetFormat(meisaiRow(counter).RuikeiKingaku2, "###,###,###,###", 15, warning))
-                                    report.Text("Kigo1Hyoka2(51)", meisaiRow(counter).Kigo2)
+                                    report.Text("Kigo2Hyoka1(51)", meisaiRow(counter).Kigo2)
                                     report.Text("TogetsuKingaku3Hyoka1(51)", Strings.RSetFormat(meisaiRow(counter).TogetsuKingaku3, "####,###,###", 12, warning))
                                     report.Text("RuikeiKingaku3Hyoka1(51)", Strings.RSetFormat(meisaiRow(counter).RuikeiKingaku3, "###,###,###,###", 15, warning))
                                     report.Text("Kigo3Hyoka1(51)", meisaiRow(counter).Kigo3)
