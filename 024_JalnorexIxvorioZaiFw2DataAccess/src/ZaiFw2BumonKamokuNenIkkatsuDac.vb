@@ -123,11 +123,11 @@ Public Class ZaiFw2BumonKamokuNenIkkatsuDac
       ' Rows with any other kikbn value are kept.
       cnt = ExecDelete("DELETE FROM M_ZaiBumonKamokuNenIkkatsu " & _
                        "WHERE JimushoID = @JimushoID AND " & _
-                       "NaibuID = @NaibuID AND (kikbn = 0 OR kikbn = 1)", param, 0)
+                       "NaibuID = @NaibuID AND (kikbn = 0 OR kikbn = 1)", param, DataVersion)
     Else
       cnt = ExecDelete(con, trans, "DELETE FROM M_ZaiBumonKamokuNenIkkatsu " & _
                        "WHERE JimushoID = @JimushoID AND " & _
-                       "NaibuID = @NaibuID AND (kikbn = 0 OR kikbn = 1)", param, 0)
+                       "NaibuID = @NaibuID AND (kikbn = 0 OR kikbn = 1)", param, DataVersion)
     End If
 
     ' Returns the count from ExecDelete unchanged.
