@@ -120,9 +120,9 @@ Public Class ZaiFw2BumonYosanDac
 
         Dim ret As Integer = 0
         If con Is Nothing Then
-            ret = MyBase.ExecDelete("DELETE FROM M_ZaiBumonYosan WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND kikbn = @kikbn", param, 0)
+            ret = MyBase.ExecDelete("DELETE FROM M_ZaiBumonYosan WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND kikbn = @kikbn", param, DataVersion)
         Else
-            ret = MyBase.ExecDelete(con, trans, "DELETE FROM M_ZaiBumonYosan WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND kikbn = @kikbn", param, 0)
+            ret = MyBase.ExecDelete(con, trans, "DELETE FROM M_ZaiBumonYosan WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND kikbn = @kikbn", param, DataVersion)
         End If
         Return ret
 
