@@ -39,10 +39,10 @@ Public Class ZaiFw2ChohyoHyoKbnDac
         ' in M05.
         Dim sql As New System.Text.StringBuilder("SELECT M01.HyoKbn, M01.HyoKbnName, M02.Renban, " & _
                                                   "CASE WHEN M03.InyoKamokuNaibuID IS NULL THEN NULL ELSE M02.UchiwakeNumber END AS UchiwakeNumber," & _
-                                                            "CASE M03.InyoKamokuKbn WHEN '0' THEN '科目' WHEN '1' THEN '合計' WHEN NULL THEN '' END" & _
+                                                            "CASE M03.InyoKamokuKbn WHEN '0' THEN '科目' WHEN '1' THEN '合計' ELSE '' END" & _
                                                             " AS InyoKamokuKbn, " & _
                                                             "CASE M03.InyoKamokuKbn WHEN '0' THEN M04.KamokuCode " & _
-                                                            "WHEN '1'THEN NULL WHEN NULL THEN '' END AS InyoKamokuCode, " & _
+                                                            "WHEN '1'THEN NULL ELSE '' END AS InyoKamokuCode, " & _
                                                             "CASE WHEN M03.InyoKamokuKbn = '0' THEN (CASE WHEN 7 <= @ChohyoNumber And @ChohyoNumber <= 9 " & _
                                                             "THEN REPLACE(REPLACE(M04.KamokuName,' ',''),'　','') ELSE REPLACE(REPLACE(M04.HyojiName ,' ',''),'　','') END) " & _
                                                             "ELSE " & _
