@@ -159,9 +159,9 @@ Public Class ZaiFw2FusenDac
         Dim cnt As Integer = 0
 
         If con Is Nothing Then
-            cnt = ExecDelete(sql, colParam)
+            cnt = ExecDelete(sql, colParam, DataVersion)
         Else
-            cnt = ExecDelete(con, trans, sql, colParam)
+            cnt = ExecDelete(con, trans, sql, colParam, DataVersion)
         End If
 
         Return cnt
