@@ -932,6 +932,7 @@ Public Class ZaiFw2KanjoKamokuDac
                               " FROM M_ZaiKoteihiHiritsu AS Mkotei INNER JOIN M_ZaiKanjoKamoku AS Mkanjo" &
                               " ON Mkotei.KamokuNaibuID = Mkanjo.KamokuNaibuID" &
                               " AND Mkotei.NaibuID = Mkanjo.NaibuID" &
+                              " AND Mkotei.JimushoID = Mkanjo.JimushoID" &
                               " AND Mkotei.KiKbn = @kikbn" &
                               " WHERE Mkanjo.JimushoID = @jimushoID" &
                               " AND Mkanjo.NaibuID = @NaibuID" &
@@ -946,6 +947,7 @@ Public Class ZaiFw2KanjoKamokuDac
                               " FROM M_ZaiKoteihiHiritsu AS Mkotei INNER JOIN M_ZaiKanjoKamoku AS Mkanjo" &
                               " ON Mkotei.KamokuNaibuID = Mkanjo.KamokuNaibuID" &
                               " AND Mkotei.NaibuID = Mkanjo.NaibuID" &
+                              " AND Mkotei.JimushoID = Mkanjo.JimushoID" &
                               " AND Mkotei.KiKbn = @kikbn" &
                               " WHERE Mkanjo.JimushoID = @jimushoID" &
                               " AND Mkanjo.NaibuID = @NaibuID" &
