@@ -147,9 +147,9 @@ Imports Jalnorex.Ixvorio.Framework.Library.NullReplace
         If (con Is Nothing) Then
             ' If no row matches both IDs, the query yields no value. The scalar goes through
             ' NDec rather than a direct CDec.
-            Return NDec(ExecScalar(sqlSb.ToString(), sqlParams, 0))
+            Return NDec(ExecScalar(sqlSb.ToString(), sqlParams, dataVersion))
         Else
-            Return NDec(ExecScalar(con, trans, sqlSb.ToString(), sqlParams, 0))
+            Return NDec(ExecScalar(con, trans, sqlSb.ToString(), sqlParams, dataVersion))
         End If
     End Function
 
