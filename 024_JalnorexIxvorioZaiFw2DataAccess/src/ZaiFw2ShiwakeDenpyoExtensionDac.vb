@@ -197,9 +197,9 @@ Public Class ZaiFw2ShiwakeDenpyoExtensionDac
 
         Dim cnt As Integer = 0
         If (con Is Nothing) Then
-            cnt = ExecDelete(sqlDelete, pc, 0)
+            cnt = ExecDelete(sqlDelete, pc, DataVersion)
         Else
-            cnt = ExecDelete(con, trans, sqlDelete, pc, 0)
+            cnt = ExecDelete(con, trans, sqlDelete, pc, DataVersion)
         End If
         Return cnt
     End Function
