@@ -21,12 +21,12 @@ Public Class ZaiFw2ShiwakeListInputControlDac
 
         ' Both periods go into one table. Months whose KiKbn is '0' are shifted by 13 so their
         ' numbers never collide with the other period; for example month 3 becomes 16. The
-        ' filter applies to the source month number, so month 13 is left out for both periods.
+        ' filter applies to the source month number, so month 13 is kept only where KiKbn is not '0'.
         sql.Append("INSERT INTO @TsukisuuTable ")
         sql.Append("    SELECT CASE KiKbn WHEN '0' THEN Tsukisu + 13 ELSE Tsukisu END Tsukisu,")
         sql.Append("           KikanFrom, KikanTo ")
         sql.Append("    FROM   UF_ZaiFwGetTsukiInfo(@JimushoID, @NaibuID, 1) ")
-        sql.Append("    WHERE  Tsukisu<>13;")
+        sql.Append("    WHERE  KiKbn<>'0' OR Tsukisu<>13;")
 
 
         sql.Append("SELECT t0.Tsukisu, t0.DateFrom, t0.DateTo,")
