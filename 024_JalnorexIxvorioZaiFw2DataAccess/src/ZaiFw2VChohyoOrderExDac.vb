@@ -421,7 +421,11 @@ Public Class ZaiFw2VChohyoOrderExDac
         params.Add("@NaibuID", naibuID)
         params.Add("@ChohyoNumber", chohyoNumber)
         Dim ds As DataSet
-        ds = ExecSelect(sql.ToString(), params, AddressOf GetVZaiChohyoOrderExData, dataVersion)
+        If con Is Nothing Then
+            ds = ExecSelect(sql.ToString(), params, AddressOf GetVZaiChohyoOrderExData, dataVersion)
+        Else
+            ds = ExecSelect(con, trans, sql.ToString(), params, AddressOf GetVZaiChohyoOrderExData, dataVersion)
+        End If
 
         Return ds
     End Function
@@ -602,7 +606,11 @@ Public Class ZaiFw2VChohyoOrderExDac
         params.Add("@NaibuID", naibuID)
         Dim ds As DataSet
         ' データ取得処理の実行
-        ds = ExecSelect(sql.ToString, params, AddressOf GetVZaiChohyoOrderExData, dataVersion)
+        If con Is Nothing Then
+            ds = ExecSelect(sql.ToString, params, AddressOf GetVZaiChohyoOrderExData, dataVersion)
+        Else
+            ds = ExecSelect(con, trans, sql.ToString, params, AddressOf GetVZaiChohyoOrderExData, dataVersion)
+        End If
 
         Return ds
     End Function
