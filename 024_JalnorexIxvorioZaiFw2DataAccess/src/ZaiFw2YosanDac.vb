@@ -46,9 +46,9 @@ Public Class ZaiFw2YosanDac
         ' count.
         Dim rtnCnt As Integer = 0
         If con Is Nothing Then
-            rtnCnt = ExecDelete("DELETE FROM M_ZaiYosan WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND kikbn = @kikbn", parameters, 0)
+            rtnCnt = ExecDelete("DELETE FROM M_ZaiYosan WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND kikbn = @kikbn", parameters, DataVersion)
         Else
-            rtnCnt = ExecDelete(con, trans, "DELETE FROM M_ZaiYosan WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND kikbn = @kikbn", parameters, 0)
+            rtnCnt = ExecDelete(con, trans, "DELETE FROM M_ZaiYosan WHERE JimushoID = @JimushoID AND NaibuID = @NaibuID AND kikbn = @kikbn", parameters, DataVersion)
         End If
         Return rtnCnt
     End Function
