@@ -191,7 +191,7 @@ Public Class ZaiSwHistoryDac
            ' Values are read from the current M_ZaiShiwakeDenpyo rows, so the history records
            ' each slip as stored at the time of this call.
            sql.Append("	SELECT t0.JimushoID,t0.NaibuID,t0.SerialNumber,")
-           sql.Append("		t1.Renban,")
+           sql.Append("		ISNULL(t1.Renban, 1),")
            sql.Append("     @ActionKbn,@UserID,@SetDate,@ActionKinoKbn,")
            sql.Append("     t0.DeleteKbn,t0.KessanKbn,t0.DenpyoNumber,t0.DenpyoDate,")
            sql.Append("     t0.KariKamokuNaibuID,t0.KariHojoNaibuID,t0.KariBumonNaibuID,")
