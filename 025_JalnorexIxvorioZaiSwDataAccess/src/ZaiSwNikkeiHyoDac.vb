@@ -65,7 +65,7 @@ Public Class ZaiSwNikkeiHyoDac
     ''' 2004/09/06  Created
     ''' </history>
     Public Sub RegistKamokuInfoData(ByVal userContext As UserContextData, ByVal nikkeiHyoData As ZaiSwNikkeiHyoData)
-        Dim con As SqlConnection
+        Dim con As SqlConnection = Nothing
 
         Dim dac As New ZaiSwNikkeiHyoKamokuInfoDac
 
@@ -97,6 +97,10 @@ Public Class ZaiSwNikkeiHyoDac
 
         Catch ex As Exception
             Throw New Pap05DBException("データベースアクセス時に例外が発生しました", ex)
+        Finally
+            If con IsNot Nothing Then
+                con.Dispose()
+            End If
         End Try
 
     End Sub
