@@ -332,7 +332,7 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
         '集計科目残高情報取得
         gokeiKamokuZandakaTokiData = ZaiFw2ZandakaLogic.GetGokeiKamokuZandakaInfo(userContext, 1)
         gokeiKamokuZandakaZenkiData = ZaiFw2ZandakaLogic.GetGokeiKamokuZandakaInfo(userContext, 2)
-        gokeiKamokuZandakaZenkiData = ZaiFw2ZandakaLogic.GetGokeiKamokuZandakaInfo(userContext, 3)
+        gokeiKamokuZandakaZenzenkiData = ZaiFw2ZandakaLogic.GetGokeiKamokuZandakaInfo(userContext, 3)
         '科目残高情報取得
         kamokuZandakaTokiData = ZaiFw2ZandakaLogic.GetKamokuZandakaInfo(userContext, 1)
         kamokuZandakaZenkiData = ZaiFw2ZandakaLogic.GetKamokuZandakaInfo(userContext, 2)
