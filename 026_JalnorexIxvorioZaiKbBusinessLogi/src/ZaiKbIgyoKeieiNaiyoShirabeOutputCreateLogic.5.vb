@@ -407,16 +407,26 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
             ' summary account rows in gokeiKamokuData are ignored.
             gokeiKamokuZandaka = CType(gokeiKamokuZandkaData.C_ZaiGokeiKamokuZandaka.Select(String.Format("GokeiNaibuID = {0}", gokeiKamokuData.M_ZaiGokeiKamoku(0).GokeiNaibuID)), CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow())
 
-            '期首残高
-            addGokeiKamokuZandakaDataRow.KishuZandaka = gokeiKamokuZandaka(0).KishuZandaka
-            ' The same 52 columns as in the account total are copied: suffixes 1 to 13 in four
-            ' families.
-            For loopCount As Integer = 1 To 13
-                addGokeiKamokuZandakaDataRow("HasseiGaku" + loopCount.ToString + "KessanNashi") = gokeiKamokuZandaka(0)("HasseiGaku" + loopCount.ToString + "KessanNashi")
-                addGokeiKamokuZandakaDataRow("Zandaka" + loopCount.ToString + "KessanNashi") = gokeiKamokuZandaka(0)("Zandaka" + loopCount.ToString + "KessanNashi")
-                addGokeiKamokuZandakaDataRow("HasseiGaku" + loopCount.ToString) = gokeiKamokuZandaka(0)("HasseiGaku" + loopCount.ToString)
-                addGokeiKamokuZandakaDataRow("Zandaka" + loopCount.ToString) = gokeiKamokuZandaka(0)("Zandaka" + loopCount.ToString)
-            Next
+            If 0 < gokeiKamokuZandaka.Length Then
+                '期首残高
+                addGokeiKamokuZandakaDataRow.KishuZandaka = gokeiKamokuZandaka(0).KishuZandaka
+                ' The same 52 columns as in the account total are copied: suffixes 1 to 13 in four
+                ' families.
+                For loopCount As Integer = 1 To 13
+                    addGokeiKamokuZandakaDataRow("HasseiGaku" + loopCount.ToString + "KessanNashi") = gokeiKamokuZandaka(0)("HasseiGaku" + loopCount.ToString + "KessanNashi")
+                    addGokeiKamokuZandakaDataRow("Zandaka" + loopCount.ToString + "KessanNashi") = gokeiKamokuZandaka(0)("Zandaka" + loopCount.ToString + "KessanNashi")
+                    addGokeiKamokuZandakaDataRow("HasseiGaku" + loopCount.ToString) = gokeiKamokuZandaka(0)("HasseiGaku" + loopCount.ToString)
+                    addGokeiKamokuZandakaDataRow("Zandaka" + loopCount.ToString) = gokeiKamokuZandaka(0)("Zandaka" + loopCount.ToString)
+                Next
+            Else
+                addGokeiKamokuZandakaDataRow.KishuZandaka = 0
+                For loopCount As Integer = 1 To 13
+                    addGokeiKamokuZandakaDataRow("HasseiGaku" + loopCount.ToString + "KessanNashi") = 0
+                    addGokeiKamokuZandakaDataRow("Zandaka" + loopCount.ToString + "KessanNashi") = 0
+                    addGokeiKamokuZandakaDataRow("HasseiGaku" + loopCount.ToString) = 0
+                    addGokeiKamokuZandakaDataRow("Zandaka" + loopCount.ToString) = 0
+                Next
+            End If
 
         End If
 
