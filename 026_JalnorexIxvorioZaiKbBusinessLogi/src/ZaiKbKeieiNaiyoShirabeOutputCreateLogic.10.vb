@@ -60,7 +60,9 @@ Partial Public Class ZaiKbKeieiNaiyoShirabeOutputCreateLogic
 
         '標準長計売上(千円)の取得
         '処理月までの売上
-        rowKeieiSonnekiBunkitenMeisai.Uriagedaka = Math.RoundDown(NullReplace.NDec(CType(Me.tokiJunUriage.C_ZaiGokeiKamokuZandaka(0), DataRow)("Zandaka" & shoriTsuki.ToString & kessanAriNashi)) / 1000, 0)
+        If Me.tokiJunUriage.C_ZaiGokeiKamokuZandaka.Count <> 0 Then
+            rowKeieiSonnekiBunkitenMeisai.Uriagedaka = Math.RoundDown(NullReplace.NDec(CType(Me.tokiJunUriage.C_ZaiGokeiKamokuZandaka(0), DataRow)("Zandaka" & shoriTsuki.ToString & kessanAriNashi)) / 1000, 0)
+        End If
 
         ' Koteihi1 stays unset when koteihiRuikei is zero, even if eigyoGai is not.
         If koteihiRuikei <> 0 Then
