@@ -418,8 +418,8 @@ Partial Public Class ZaiKbKeieiNaiyoShirabeOutputCreateLogic
         '-- 13.負債・純資産
         row = taishakuTaishoMeisai.C_ZaiKeieiTaishakuTaishoMeisai.NewC_ZaiKeieiTaishakuTaishoMeisaiRow
         row.KomokuNumber = 13
-        row.Kingaku = NDec(tokiFusaijunsisan.C_ZaiGokeiKamokuZandaka(0).Item("Zandaka" & shoriTsuki.ToString & kessanAriNashi)) / 1000
         If tokiFusaijunsisan.C_ZaiGokeiKamokuZandaka.Count <> 0 Then
+            row.Kingaku = NDec(tokiFusaijunsisan.C_ZaiGokeiKamokuZandaka(0).Item("Zandaka" & shoriTsuki.ToString & kessanAriNashi)) / 1000
             ' Item 13 is divided by its own total, so its Koseihi is 100 whenever that total is
             ' not zero.
             If zenkiFusaijunsisan.C_ZaiGokeiKamokuZandaka.Count <> 0 Then
