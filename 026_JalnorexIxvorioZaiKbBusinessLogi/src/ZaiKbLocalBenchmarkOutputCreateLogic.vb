@@ -335,7 +335,7 @@ Public Class ZaiKbLocalBenchmarkOutputCreateLogic
             ' Capital is taken only when hojinKojinKbn is False; otherwise it is 0.
             If Not hojinKojinKbn Then
                 Dim base As Decimal = GetGokeiKamokuZandakaKingaku(userContext, yosoData, gokeiZandakaDataToki, "Shihonkin", targetField)
-                bunsekiInfo.Shihonkin = GetNenKanzanKingaku(base)
+                bunsekiInfo.Shihonkin = base
             Else
                 bunsekiInfo.Shihonkin = 0
             End If
@@ -351,7 +351,7 @@ Public Class ZaiKbLocalBenchmarkOutputCreateLogic
             bunsekiInfo.Kariirekin = GetNenKanzanKingaku(base31 + base32)
 
             Dim base41 As Decimal = GetGokeiKamokuZandakaKingaku(userContext, yosoData, gokeiZandakaDataToki, "GenkinYokin", targetField)
-            bunsekiInfo.GenkinYokin = GetNenKanzanKingaku(base41)
+            bunsekiInfo.GenkinYokin = base41
 
             Dim base42 As Decimal = GetKamokuZandakaKingaku(userContext, yosoData, zandakaDataToki, "RangeCFGenkaShokyakuhi", targetField)
             bunsekiInfo.GenkaShokyakuhi = GetNenKanzanKingaku(base42)
@@ -363,19 +363,19 @@ Public Class ZaiKbLocalBenchmarkOutputCreateLogic
             bunsekiInfo.Fusai = GetNenKanzanKingaku(base52)
 
             Dim base61 As Decimal = GetKamokuZandakaKingaku(userContext, yosoData, zandakaDataToki, "RangeUrikakekin", targetField)
-            bunsekiInfo.Urikakekin = GetNenKanzanKingaku(base61)
+            bunsekiInfo.Urikakekin = base61
 
             Dim base62 As Decimal = GetKamokuZandakaKingaku(userContext, yosoData, zandakaDataToki, "RangeUketoritegata", targetField)
-            bunsekiInfo.Uketoritegata = GetNenKanzanKingaku(base62)
+            bunsekiInfo.Uketoritegata = base62
 
             Dim base71 As Decimal = GetGokeiKamokuZandakaKingaku(userContext, yosoData, gokeiZandakaDataToki, "TanaoroshiShisan", targetField)
-            bunsekiInfo.TanaoroshiShisan = GetNenKanzanKingaku(base71)
+            bunsekiInfo.TanaoroshiShisan = base71
 
             Dim base72 As Decimal = GetKamokuZandakaKingaku(userContext, yosoData, zandakaDataToki, "Rangekaikakekin", targetField)
-            bunsekiInfo.Kaikakekin = GetNenKanzanKingaku(base72)
+            bunsekiInfo.Kaikakekin = base72
 
             Dim base73 As Decimal = GetKamokuZandakaKingaku(userContext, yosoData, zandakaDataToki, "RangeShiharaitegata", targetField)
-            bunsekiInfo.Shiharaitegata = GetNenKanzanKingaku(base73)
+            bunsekiInfo.Shiharaitegata = base73
         Else
 
 
