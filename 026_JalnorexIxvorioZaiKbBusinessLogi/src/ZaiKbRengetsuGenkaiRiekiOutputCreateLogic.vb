@@ -376,7 +376,7 @@ Public Class ZaiKbRengetsuGenkaiRiekiOutputCreateLogic
 
 		' The loop below fills only columns whose month number is tsukisu-6 to tsukisu-1. Any
 		' other row is ignored.
-		tsukisuDataRow = tsukisuData.C_ZaiTsukisu.Select(String.Format("KiKbn = 1 AND {0} <= Tsukisu <= {1} AND YukoKbn = True", tsukisu - 6, tsukisu))
+		tsukisuDataRow = tsukisuData.C_ZaiTsukisu.Select(String.Format("KiKbn = 1 AND Tsukisu >= {0} AND Tsukisu <= {1} AND YukoKbn = True", tsukisu - 6, tsukisu))
 
 		' Defaults for columns without a matching month. For tsukisu = 3, columns 1 to 4
 		' (months -3 to 0) stay blank.
@@ -777,6 +777,7 @@ Public Class ZaiKbRengetsuGenkaiRiekiOutputCreateLogic
 			ElseIf chohyoOrderExDataRowNN.Length > 1 Then
 				'対象の科目が複数ある場合
 				Dim lastKamokuHyouji As Integer = 0
+				dataFlag = False
 				' Several accounts share this line. Only account lines are summed, and rows of
 				' any other kind are skipped with the group.
 				If chohyoOrderExDataRowNN(0).GyoKbn = "0" Then
