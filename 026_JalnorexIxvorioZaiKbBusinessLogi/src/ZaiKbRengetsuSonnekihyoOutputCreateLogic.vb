@@ -739,12 +739,13 @@ Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogic
 
                             Next
 
+                            ' Moves the loop counter forward by the number of layout rows of
+                            ' this line, less one. For example, three layout rows skip the next
+                            ' two layout rows of the sorted list.
+                            cnt1 = cnt1 + (chohyoOrderExDataRowNN.Length - 1)
+
                             '名称順でソート
                             chohyoOrderExDataRowNN = DirectCast(Me.chohyoOrderExData.V_ZaiChohyoOrderEx.Select(sb.ToString, "KamokuCodeChar ASC"), VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow())
-                            ' Moves the loop counter forward by the number of rows kept above,
-                            ' less one. For example, three kept rows skip the next two layout
-                            ' rows of the sorted list.
-                            cnt1 = cnt1 + (chohyoOrderExDataRowNN.Length - 1)
 
                         End If
 
@@ -892,9 +893,9 @@ Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogic
 
                             Next
 
+                            cnt1 = cnt1 + (chohyoOrderExDataRowNN.Length - 1)
                             '名称順でソート
                             chohyoOrderExDataRowNN = DirectCast(Me.chohyoOrderExData.V_ZaiChohyoOrderEx.Select(sb.ToString, "KamokuCodeChar ASC"), VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow())
-                            cnt1 = cnt1 + (chohyoOrderExDataRowNN.Length - 1)
 
                         End If
 
@@ -1323,9 +1324,8 @@ Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogic
                         ' 12, so 300 in month 12 and 50 in the closing month show 350 in
                         ' Kingaku12. This overwrites what the month-12 pass of this loop
                         ' wrote. The closing month is added here without a validity test.
-                        ' Chk12 then compares the sum with the annual budget NenYosanGaku, not
-                        ' with the month-12 budget.
-                        If NullReplace.NDec(sonnekiMeisaiRow.Kingaku12) <> 0 AndAlso NullReplace.NDec(kamokuYosanDataRow(0).NenYosanGaku) <> 0 Then
+                        ' Chk12 then compares the sum with the month-12 budget YosanGaku12.
+                        If NullReplace.NDec(sonnekiMeisaiRow.Kingaku12) <> 0 AndAlso NullReplace.NDec(kamokuYosanDataRow(0).YosanGaku12) <> 0 Then
 
                             If chohyoOrderExRow.HyoKbn = 1 Then
                                 '営業の場合
@@ -1335,9 +1335,9 @@ Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogic
                                     Case 1 To 7, 16, 48, 49, 51, 53
                                         '1-7,16,48,49,51,53
 
-                                        If NullReplace.NDec(kamokuYosanDataRow(0).NenYosanGaku) <> 0 Then
+                                        If NullReplace.NDec(kamokuYosanDataRow(0).YosanGaku12) <> 0 Then
 
-                                            decWariai = ((NullReplace.NDec(kamokuZanDataRow(0)("HasseiGaku12" & kessan)) + NullReplace.NDec(kamokuZanDataRow(0)("HasseiGaku13" & kessan))) / NullReplace.NDec(kamokuYosanDataRow(0).NenYosanGaku)) * 100
+                                            decWariai = ((NullReplace.NDec(kamokuZanDataRow(0)("HasseiGaku12" & kessan)) + NullReplace.NDec(kamokuZanDataRow(0)("HasseiGaku13" & kessan))) / NullReplace.NDec(kamokuYosanDataRow(0).YosanGaku12)) * 100
 
                                             If decWariai < 80 Then
                                                 sonnekiMeisaiRow.Chk12 = "#"
@@ -1356,9 +1356,9 @@ Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogic
                                     Case Else
                                         '上記以外
 
-                                        If NullReplace.NDec(kamokuYosanDataRow(0).NenYosanGaku) <> 0 Then
+                                        If NullReplace.NDec(kamokuYosanDataRow(0).YosanGaku12) <> 0 Then
 
-                                            decWariai = ((NullReplace.NDec(kamokuZanDataRow(0)("HasseiGaku12" & kessan)) + NullReplace.NDec(kamokuZanDataRow(0)("HasseiGaku13" & kessan))) / NullReplace.NDec(kamokuYosanDataRow(0).NenYosanGaku)) * 100
+                                            decWariai = ((NullReplace.NDec(kamokuZanDataRow(0)("HasseiGaku12" & kessan)) + NullReplace.NDec(kamokuZanDataRow(0)("HasseiGaku13" & kessan))) / NullReplace.NDec(kamokuYosanDataRow(0).YosanGaku12)) * 100
 
                                             If decWariai < 100 Then
                                                 sonnekiMeisaiRow.Chk12 = String.Empty
@@ -1379,9 +1379,9 @@ Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogic
 
                             Else
 
-                                If NullReplace.NDec(kamokuYosanDataRow(0).NenYosanGaku) <> 0 Then
+                                If NullReplace.NDec(kamokuYosanDataRow(0).YosanGaku12) <> 0 Then
 
-                                    decWariai = ((NullReplace.NDec(kamokuZanDataRow(0)("HasseiGaku12" & kessan)) + NullReplace.NDec(kamokuZanDataRow(0)("HasseiGaku13" & kessan))) / NullReplace.NDec(kamokuYosanDataRow(0).NenYosanGaku)) * 100
+                                    decWariai = ((NullReplace.NDec(kamokuZanDataRow(0)("HasseiGaku12" & kessan)) + NullReplace.NDec(kamokuZanDataRow(0)("HasseiGaku13" & kessan))) / NullReplace.NDec(kamokuYosanDataRow(0).YosanGaku12)) * 100
 
                                     If decWariai < 100 Then
                                         sonnekiMeisaiRow.Chk12 = String.Empty
@@ -2043,6 +2043,9 @@ Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogic
                 '項目：科目コード
                 sonnekiMeisaiRow.KamokuCode = chohyoOrderExRow.KamokuCode.ToString
 
+                '項目：予算金額
+                sonnekiMeisaiRow.YosanKingaku = NullReplace.NDec(kamokuYosanDataRow(0).NenYosanGaku) * decHantei
+
                 '実績の場合
                 If "0".Equals(outputStyleDataRow.KbRengetsuSonnekiKingakuShurui) Then
 
@@ -2161,7 +2164,7 @@ Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogic
                             If decJikanbun <> 0 Then
 
                                 '分子(  発生金額 ): 分母(  予算金額) = メモ25(    z% )
-                                sonnekiMeisaiRow.Wariai = Framework.Library.Math.RoundDown((sonnekiMeisaiRow.RuikeiKingaku / decJikanbun) * 100, 2)
+                                sonnekiMeisaiRow.Wariai = Framework.Library.Math.RoundDown((sonnekiMeisaiRow.RuikeiKingaku * decHantei / decJikanbun) * 100, 2)
 
                                 If sonnekiMeisaiRow.RuikeiKingaku <> 0 Then
                                     '評価
@@ -2186,7 +2189,7 @@ Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogic
                             If Not kamokuYosanDataRow(0).NenYosanGaku = 0 Then
 
                                 '分子(  発生金額 ): 分母(  予算金額) = メモ25(    z% )
-                                sonnekiMeisaiRow.Wariai = Framework.Library.Math.RoundDown((sonnekiMeisaiRow.RuikeiKingaku / kamokuYosanDataRow(0).NenYosanGaku) * 100, 2)
+                                sonnekiMeisaiRow.Wariai = Framework.Library.Math.RoundDown((sonnekiMeisaiRow.RuikeiKingaku * decHantei / kamokuYosanDataRow(0).NenYosanGaku) * 100, 2)
 
                                 If sonnekiMeisaiRow.RuikeiKingaku <> 0 Then
                                     '評価
@@ -2911,7 +2914,7 @@ Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogic
                             '発生金額 <> 0 And 予算金額 <> 0の場合、評価をＰＬＯＴ
                             '分子(  発生金額 ): 分母(  予算金額) = 時間分(    z% )
                             If Not sonnekiMeisaiRow.RuikeiKingaku = 0 AndAlso Not decJikanbun = 0D Then
-                                decTsukibun = sonnekiMeisaiRow.RuikeiKingaku / decJikanbun
+                                decTsukibun = sonnekiMeisaiRow.RuikeiKingaku / decJikanbun * 100
                                 sonnekiMeisaiRow.RuikeiChk = GetCheck(chohyoOrderExRow, decTsukibun)
                             Else
                                 sonnekiMeisaiRow.RuikeiChk = String.Empty
