@@ -349,7 +349,7 @@ Partial Public Class ZaiKbShikinguriJikokinyu1OutputCreateLogic
                                     If (shiharaiTegataKamokuZandakaRows(k).TotalSeifuKbn = "P") Then
                                         zanGokei += NullReplace.NDec(shiharaiTegataKamokuZandakaRows(k)("Zandaka" & CType(shoriTsukisu(i), String) & kessankuburi))
                                     Else
-                                        zanGokei -= NullReplace.NDec(shiharaiTegataKamokuZandakaRows(k)("Zandaka" & CType(shoriTsukisu(i), String) & kessankuburi)) * -1
+                                        zanGokei += NullReplace.NDec(shiharaiTegataKamokuZandakaRows(k)("Zandaka" & CType(shoriTsukisu(i), String) & kessankuburi)) * -1
                                     End If
                                 Next k
                             Else
@@ -371,7 +371,7 @@ Partial Public Class ZaiKbShikinguriJikokinyu1OutputCreateLogic
                                     If (eigyogaiShiharaiTegataKamokuZandakaRows(k).TotalSeifuKbn = "P") Then
                                         zanGokei += NullReplace.NDec(eigyogaiShiharaiTegataKamokuZandakaRows(k)("Zandaka" & CType(shoriTsukisu(i), String) & kessankuburi))
                                     Else
-                                        zanGokei -= NullReplace.NDec(eigyogaiShiharaiTegataKamokuZandakaRows(k)("Zandaka" & CType(shoriTsukisu(i), String) & kessankuburi)) * -1
+                                        zanGokei += NullReplace.NDec(eigyogaiShiharaiTegataKamokuZandakaRows(k)("Zandaka" & CType(shoriTsukisu(i), String) & kessankuburi)) * -1
                                     End If
                                 Next k
                             Else
