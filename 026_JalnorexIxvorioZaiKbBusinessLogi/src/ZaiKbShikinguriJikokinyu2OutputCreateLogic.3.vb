@@ -246,9 +246,9 @@ Partial Public Class ZaiKbShikinguriJikokinyu2OutputCreateLogic
                             If shoriTsukisu(NRetsuKbn) <> 13 Then
                                 '一般財産預金利子
                                 zandakaDataRow.NGenYokin = NullReplace.NDec(shikinguriDataRow021("ShikinGuriJisseki" & shoriTsukisu(NRetsuKbn) & kessanHyoji0101)) _
-                                       + NullReplace.NDec(shikinguriDataRow252("ShikinGuriJisseki" & shoriTsukisu(NRetsuKbn)))
+                                       + NullReplace.NDec(shikinguriDataRow252("ShikinGuriJisseki" & shoriTsukisu(NRetsuKbn) & kessanHyoji0101))
                                 '財産預かり金利子
-                                zandakaDataRow.NTegata = NullReplace.NDec(shikinguriDataRow022("ShikinGuriJisseki" & shoriTsukisu(NRetsuKbn)))
+                                zandakaDataRow.NTegata = NullReplace.NDec(shikinguriDataRow022("ShikinGuriJisseki" & shoriTsukisu(NRetsuKbn) & kessanHyoji0101))
                             Else
                                 '一般財産預金利子
                                 zandakaDataRow.NGenYokin = NullReplace.NDec(shikinguriDataRow021("ShikinGuriJisseki12" & kessanHyoji0101)) _
@@ -700,8 +700,8 @@ Partial Public Class ZaiKbShikinguriJikokinyu2OutputCreateLogic
                                                         + NullReplace.NDec(shikinguriDataRow232("ShikinGuriJisseki13" & kessanHyoji0101)) _
                                                         + NullReplace.NDec(shikinguriDataRow242("ShikinGuriJisseki12" & kessanHyoji0101)) _
                                                         + NullReplace.NDec(shikinguriDataRow242("ShikinGuriJisseki13" & kessanHyoji0101)) _
-                                                        + NullReplace.NDec(shikinguriDataRow262("ShikinGuriJisseki12" & kessanHyoji0101)) _
-                                                        + NullReplace.NDec(shikinguriDataRow262("ShikinGuriJisseki13" & kessanHyoji0101)))
+                                                        + NullReplace.NDec(shikinguriDataRow362("ShikinGuriJisseki12" & kessanHyoji0101)) _
+                                                        + NullReplace.NDec(shikinguriDataRow362("ShikinGuriJisseki13" & kessanHyoji0101)))
                             End If
 
                         Case 18
