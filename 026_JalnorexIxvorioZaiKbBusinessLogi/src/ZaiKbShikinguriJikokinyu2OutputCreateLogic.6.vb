@@ -53,9 +53,12 @@ Partial Public Class ZaiKbShikinguriJikokinyu2OutputCreateLogic
                 End If
             Next
 
-            ' If the master has no rows, the filter is an empty string, and DataTable.Select
-            ' with an empty filter returns every row of C_ZaiKamokuZandaka rather than none.
+            ' If the master has no rows, no balance rows are selected, since DataTable.Select
+            ' with an empty filter would return every row of C_ZaiKamokuZandaka.
             ' The rows come back in table order, not master order.
+            If M_ZaiKanjoKamokuRows.Length = 0 Then
+                Return New CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow() {}
+            End If
             Dim C_ZaiKamokuZandakarow() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow = CType(kamokuZandakaData.C_ZaiKamokuZandaka.Select(strKanjoKamokuZan.ToString()) _
                                 , CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow())
 
@@ -650,12 +653,12 @@ Partial Public Class ZaiKbShikinguriJikokinyu2OutputCreateLogic
         Else
             ' 翌月繰越
             zandaka = NDec(shikinguriDataRow051.Item("ShikinGuriJisseki" & shoriTsukisu(tsukiCount) & kessan)) _
-                - (NDec(shikinguriDataRow251.Item("ShikinGuriJisseki" & shoriTsukisu(tsukiCount) & kessan)) _
+                - NDec(shikinguriDataRow251.Item("ShikinGuriJisseki" & shoriTsukisu(tsukiCount) & kessan)) _
             - NDec(shikinguriDataRow252.Item("ShikinGuriJisseki" & shoriTsukisu(tsukiCount) & kessan)) _
          + NDec(shikinguriDataRow261.Item("ShikinGuriJisseki" & shoriTsukisu(tsukiCount) & kessan)) _
          + NDec(shikinguriDataRow271.Item("ShikinGuriJisseki" & shoriTsukisu(tsukiCount) & kessan)) _
          + NDec(shikinguriDataRow281.Item("ShikinGuriJisseki" & shoriTsukisu(tsukiCount) & kessan)) _
-         + NDec(shikinguriDataRow291.Item("ShikinGuriJisseki" & shoriTsukisu(tsukiCount) & kessan)))
+         + NDec(shikinguriDataRow291.Item("ShikinGuriJisseki" & shoriTsukisu(tsukiCount) & kessan))
         End If
 
         ' The rows 051, 251, 252, 261, 271, 281 and 291 must already be set by
