@@ -16,8 +16,8 @@ Imports System.Text
 ''' Builds the header and detail datasets for one client over a range of months. The per-line
 ''' arrays (bHyoKbn to dataHantei) are indexed by GyoRenban, from 0 to 48, and only 1 to 48 are
 ''' ever printed. kingaku1 holds the oldest period (kikbn 5) and kingaku5 the current one (kikbn
-''' 1). All of this state lives on the instance and is not cleared between the months of one
-''' CreateReportData call.
+''' 1). All of this state lives on the instance; of it, only dataHantei is cleared for each month
+''' of one CreateReportData call.
 ''' </summary>
 Public Class ZaiKbYoyakuGokiBSPLOutputCreateLogic
     Inherits BusinessLogicBase
@@ -337,6 +337,9 @@ Public Class ZaiKbYoyakuGokiBSPLOutputCreateLogic
             nendo5Tsukisu13 = CType(zenshaNinzuData.M_ZaiZenshaNinzu.Select(String.Format("Kikbn = '{0}' AND SetteiKbn = '0'", kikbn)), ZaiZenshaNinzuData.M_ZaiZenshaNinzuRow())
             nendo5Tsukisu13Tomaru = CType(zenshaNinzuData.M_ZaiZenshaNinzu.Select(String.Format("Kikbn = '{0}' AND SetteiKbn = '1'", kikbn)), ZaiZenshaNinzuData.M_ZaiZenshaNinzuRow())
             nendo5Tsukisu13Yotaku = CType(zenshaNinzuData.M_ZaiZenshaNinzu.Select(String.Format("Kikbn = '{0}' AND SetteiKbn = '2'", kikbn)), ZaiZenshaNinzuData.M_ZaiZenshaNinzuRow())
+            ninzu5zennen = 0
+            ninzu4zennen = 0
+            ninzu3zennen = 0
 
             '前々期以前でテンプレートに表示区分が「0」の場合かつ末日時の場合
             If kikbn > 1 And outputStyleDataRow.KbYoyaku5kiZennnenOutput = "0" Then
@@ -592,6 +595,8 @@ Public Class ZaiKbYoyakuGokiBSPLOutputCreateLogic
 
         Dim hantei As Boolean
 
+        Array.Clear(dataHantei, 0, dataHantei.Length)
+
         For gyoRenban = 0 To chohyoOrderExData.V_ZaiChohyoOrderEx.Count - 1
 
             ' Only HyoKbn 1 rows with KamokuShiyoKbn or GokeiShiyoKbn set to 1 are printed.
@@ -718,6 +723,12 @@ Public Class ZaiKbYoyakuGokiBSPLOutputCreateLogic
                     kamokuZandakaDataRowZZ = CType(kamokuZandakaZenzenkiData.C_ZaiKamokuZandaka.Select(selectStrKamokuNaibuID.ToString(), "KamokuCodeChar ASC"), CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow())
                     kamokuZandakaDataRowZZZ = CType(kamokuZandaka3kimaeData.C_ZaiKamokuZandaka.Select(selectStrKamokuNaibuID.ToString(), "KamokuCodeChar ASC"), CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow())
                     kamokuZandakaDataRowZZZZ = CType(kamokuZandaka4kimaeData.C_ZaiKamokuZandaka.Select(selectStrKamokuNaibuID.ToString(), "KamokuCodeChar ASC"), CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow())
+
+                    kingaku1(chohyoOrderExDataRowNN(0).GyoRenban) = 0
+                    kingaku2(chohyoOrderExDataRowNN(0).GyoRenban) = 0
+                    kingaku3(chohyoOrderExDataRowNN(0).GyoRenban) = 0
+                    kingaku4(chohyoOrderExDataRowNN(0).GyoRenban) = 0
+                    kingaku5(chohyoOrderExDataRowNN(0).GyoRenban) = 0
 
                     'データが取れた場合は1件のみ科目コードに保管する
                     kamokuZandakaDataRowC = MakeKamokuZandakaData(tsukisu, chohyoOrderExDataRowNN(0).GyoRenban, kamokuZandakaDataRowC, 1)
@@ -1022,6 +1033,7 @@ Public Class ZaiKbYoyakuGokiBSPLOutputCreateLogic
         ' added to the result. Non-zero rows are copied into the result and counted.
         For i As Integer = 0 To kamokuZandakaDataRowFil.Length - 1
             mikanHantei = ChkKingaku(tsukisu, kamokuZandakaDataRowFil(i))
+            If kikbn = 1 Then mikanHantei = (SetKamokuKingakuData(kamokuZandakaDataRowFil(i), tsukisu, 1) = 0)
             If mikanHantei = True Then
                 If tmpKamokuCode.Equals(String.Empty) OrElse String.Compare(kamokuZandakaDataRowFil(i).KamokuCodeChar, tmpKamokuCode) < 0 Then
                     kamokuZandakaDataRowC = retKamokuZandakaData.C_ZaiKamokuZandaka.NewC_ZaiKamokuZandakaRow()
