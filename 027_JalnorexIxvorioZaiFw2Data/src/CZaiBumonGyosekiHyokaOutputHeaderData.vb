@@ -936,7 +936,8 @@ Public Class CZaiBumonGyosekiHyokaOutputHeaderData
             ' dataset schema.
             Dim ds As CZaiBumonGyosekiHyokaOutputHeaderData = New CZaiBumonGyosekiHyokaOutputHeaderData
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
-            ' Any number of elements from any namespace, checked laxly, may come first.
+            ' Any number of elements from the XML Schema namespace, checked laxly, may come first.
+            any1.Namespace = Global.System.Xml.Schema.XmlSchema.Namespace
             any1.MinOccurs = New Decimal(0)
             any1.MaxOccurs = Decimal.MaxValue
             any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
