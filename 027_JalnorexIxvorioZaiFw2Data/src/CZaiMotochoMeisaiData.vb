@@ -923,9 +923,10 @@ Public Class CZaiMotochoMeisaiData
             ' does not depend on any caller's data.
             Dim ds As CZaiMotochoMeisaiData = New CZaiMotochoMeisaiData()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = Global.System.Xml.Schema.XmlSchema.Namespace
             any1.MinOccurs = New Decimal(0)
-            ' Together with MinOccurs 0, this allows zero or more elements of any namespace,
-            ' processed laxly. Decimal.MaxValue is how XmlSchemaParticle expresses unbounded.
+            ' Together with MinOccurs 0, this allows zero or more elements of the XML Schema
+            ' namespace, processed laxly. Decimal.MaxValue is how XmlSchemaParticle expresses unbounded.
             any1.MaxOccurs = Decimal.MaxValue
             any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
             sequence.Items.Add(any1)
