@@ -498,7 +498,7 @@ Public Class CZaiShiwakeDenpyoTempCountData
         Public Property KakuteiDenpyoCount() As Integer
             Get
                 Try
-                    Return CType(NullReplace.NStr(Me(Me.tableC_ZaiShiwakeDenpyoTempCount.KakuteiDenpyoCountColumn.ColumnName)), Integer)
+                    Return CType(NullReplace.NInt(Me(Me.tableC_ZaiShiwakeDenpyoTempCount.KakuteiDenpyoCountColumn.ColumnName)), Integer)
                 Catch e As System.InvalidCastException
                     Throw New System.Data.StrongTypingException("�l�� DBNull �ł��邽�߁A�擾�ł��܂���B", e)
                 End Try
