@@ -51,7 +51,7 @@ End Property
 ''' DataSetをTypeIDで取得
 ''' </summary>
 ''' <param name="TypeDataSetId">取得するデータセットのタイプID</param>
-Public Function FindDataset(ByVal TypeDataSetId As String) As DataSet
+Public Overrides Function FindDataset(ByVal TypeDataSetId As String) As DataSet
 
 ' データセットの切り替え
 Select Case TypeDataSetId
@@ -69,7 +69,7 @@ End Function
 ''' <summary>
 ''' 自分自身が確保しているリソースを開放する
 ''' </summary>
-Public Sub Dispose()
+Public Overrides Sub Dispose()
 ' This throws NullReferenceException if the setter was given Nothing.
 m_CShiwakeSearchKekkaDs.Dispose()
 End Sub
