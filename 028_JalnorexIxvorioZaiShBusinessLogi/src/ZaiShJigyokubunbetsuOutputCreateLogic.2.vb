@@ -252,10 +252,10 @@ Partial Public Class ZaiShJigyokubunbetsuOutputCreateLogic
         '消費税率追加
         Dim ZeiritsuMiddle As String = String.Empty
 
-        ' Sorting by KamokuCodeChar keeps each account's rows together. The skip at the end of
-        ' the loop relies on the rows matched for an account following position i in this
-        ' order.
-        shohizeiUchiwakeShukeiRows = CType(shohizeiUchiwakeShukeiData.C_ZaiShohizeiUchiwakeShukeiInfo.Select("", "KamokuCodeChar ASC"), CZaiShohizeiUchiwakeShukeiInfoData.C_ZaiShohizeiUchiwakeShukeiInfoRow())
+        ' Sorting by KamokuCodeChar and then KazeiKbn keeps each account's rows of one range
+        ' group together. The skip at the end of the loop relies on the rows matched for an
+        ' account following position i in this order.
+        shohizeiUchiwakeShukeiRows = CType(shohizeiUchiwakeShukeiData.C_ZaiShohizeiUchiwakeShukeiInfo.Select("", "KamokuCodeChar ASC, KazeiKbn ASC"), CZaiShohizeiUchiwakeShukeiInfoData.C_ZaiShohizeiUchiwakeShukeiInfoRow())
         ' This is -1 when there are no rows. The loop body then never runs, and only the
         ' totals row is added, with zero amounts and empty rate fields.
         shohizeiUchiwakeShukeiRowsForSumma = shohizeiUchiwakeShukeiRows.Length - 1
@@ -276,12 +276,13 @@ Partial Public Class ZaiShJigyokubunbetsuOutputCreateLogic
             ElseIf (KazeiKubunHenkanNoTaikaMin <= shohizeiUchiwakeShukeiRows(i).KazeiKbn AndAlso shohizeiUchiwakeShukeiRows(i).KazeiKbn <= KazeiKubunHenkanNoTaikaMax) Then
                 searchCondition = String.Format("KamokuCode = {0} AND {1} <= KazeiKbn AND KazeiKbn <= {2} ", shohizeiUchiwakeShukeiRows(i).KamokuCode, KazeiKubunHenkanNoTaikaMin, KazeiKubunHenkanNoTaikaMax)
                 kbn = 2
-            Else
-                ' The filter matches only category 37, so an account's rows with any other
-                ' category outside the two ranges are never summed. If the account has no 37
-                ' rows, nothing is added for it.
+            ElseIf shohizeiUchiwakeShukeiRows(i).KazeiKbn = KazeiKubunKashidaore Then
+                ' The filter matches only category 37. An account's rows with any other
+                ' category outside the two ranges are skipped and never summed.
                 searchCondition = String.Format("KamokuCode = {0} AND KazeiKbn = {1} ", shohizeiUchiwakeShukeiRows(i).KamokuCode, KazeiKubunKashidaore)
                 kbn = 3
+            Else
+                Continue For
             End If
             ' Sorted by KazeiKbn, so element 0 has the lowest category. Its rate and header
             ' fields label the whole row.
