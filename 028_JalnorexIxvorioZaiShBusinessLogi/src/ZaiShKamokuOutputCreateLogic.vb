@@ -547,6 +547,9 @@ Public Class ZaiShKamokuOutputCreateLogic
 
         ' Taken from the credit side, matching the counter-account fields above.
         kamokuOutputMeisaiRow.HojoShiyoKbn = shiwakeDenpyoRow.KashiHojoShiyoKbn
+        ' InputSortNumber is copied so the detail sort in CreateReportData can order entries
+        ' within one voucher.
+        kamokuOutputMeisaiRow.InputSortNumber = shiwakeDenpyoRow.InputSortNumber
         Return kamokuOutputMeisaiRow
 
     End Function
