@@ -419,6 +419,7 @@ Public Class ZaiShKeisanOutputCreateLogic
             ListDsKeisanOutputMeisai = New List(Of CZaiKeisanOutputMeisaiData)
 
             For Each shohizeiUchiwakeData As CZaiShohizeiUchiwakeInfoData In shohizeiUchiwakeShukeiDs.CZaiShohizeiUchiwakeInfoData
+                drShohizeiUchiwake = New CZaiShohizeiUchiwakeInfoData.C_ZaiShohizeiUchiwakeInfoRow() {}
                 If 0 < shohizeiUchiwakeData.C_ZaiShohizeiUchiwakeInfo.Count Then
                     ' Only detail rows (GyoKbn = 0) are printed here. BSPLKbn DESC puts P rows
                     ' before B rows. The remaining sort keys keep an account's rows for
@@ -801,6 +802,7 @@ Public Class ZaiShKeisanOutputCreateLogic
 
             For Each shohizeiUchiwakeData As CZaiShohizeiUchiwakeInfoData In shohizeiUchiwakeShukeiDs.CZaiShohizeiUchiwakeInfoData
 
+                drShori = New CZaiShohizeiUchiwakeInfoData.C_ZaiShohizeiUchiwakeInfoRow() {}
                 If 0 < shohizeiUchiwakeData.C_ZaiShohizeiUchiwakeInfo.Count Then
                     '“ShohizeiUchiwakeID = i AND GyoKbn = 1 ”
                     drShori = DirectCast(shohizeiUchiwakeData.C_ZaiShohizeiUchiwakeInfo.Select(String.Format("ShohizeiUchiwakeID = {0} AND GyoKbn = 1", i), "Zeiritsu DESC, ZeiritsuKbn DESC"), CZaiShohizeiUchiwakeInfoData.C_ZaiShohizeiUchiwakeInfoRow())
@@ -1052,6 +1054,7 @@ Public Class ZaiShKeisanOutputCreateLogic
 
             For Each shohizeiUchiwakeData As CZaiShohizeiUchiwakeInfoData In shohizeiUchiwakeShukeiDs.CZaiShohizeiUchiwakeInfoData
 
+                drShori = New CZaiShohizeiUchiwakeInfoData.C_ZaiShohizeiUchiwakeInfoRow() {}
                 If 0 < shohizeiUchiwakeData.C_ZaiShohizeiUchiwakeInfo.Count Then
                     '“ShohizeiUchiwakeID = i AND GyoKbn = 2 ”
 
