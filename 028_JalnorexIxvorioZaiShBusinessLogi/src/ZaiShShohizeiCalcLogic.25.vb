@@ -252,17 +252,17 @@ Partial Public Class ZaiShShohizeiCalcLogic
                 Dim kazeiKbnJun As Integer = NInt(rdTotal("KazeiKbn"))
                 Select Case kazeiKbnJun
                     Case 42, 43, 52, 53, 62, 63
-                        ' These are assignments, not additions. If several rows (for example
-                        ' one per rate) share a KazeiKbn, the last row read wins.
-                        dicTemp3(kazeiKbnJun & "F") = NDec(rdTotal.Item("SonotaKingakku"))
+                        ' These are additions. If several rows (for example one per rate)
+                        ' share a KazeiKbn, their amounts are summed.
+                        dicTemp3(kazeiKbnJun & "F") += NDec(rdTotal.Item("SonotaKingakku"))
                     Case 45, 55, 65
                         ' Codes 45, 55 and 65 keep both the tax-inclusive amount (A key) and
                         ' the tax amount (C key). Codes 46, 56 and 66 keep only the tax
                         ' amount.
-                        dicTemp3(kazeiKbnJun & "A") = NDec(rdTotal.Item("ZeikomiKingaku"))
-                        dicTemp3(kazeiKbnJun & "C") = NDec(rdTotal.Item("ZeigakuKingaku"))
+                        dicTemp3(kazeiKbnJun & "A") += NDec(rdTotal.Item("ZeikomiKingaku"))
+                        dicTemp3(kazeiKbnJun & "C") += NDec(rdTotal.Item("ZeigakuKingaku"))
                     Case 46, 56, 66
-                        dicTemp3(kazeiKbnJun & "C") = NDec(rdTotal.Item("ZeigakuKingaku"))
+                        dicTemp3(kazeiKbnJun & "C") += NDec(rdTotal.Item("ZeigakuKingaku"))
                 End Select
             Next
         End If
