@@ -237,7 +237,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
                     '課税区分判定部（複合）NEW_0(旧)
                     DivideJudgementWorkAddRow(DivideJudgementWork, 1, dateStart, GetsuDate, "0", fEarlyShohizeiCalcMethodKbn, "1")
                     '課税区分判定部（複合）NEW_0(新)
-                    DivideJudgementWorkAddRow(DivideJudgementWork, 2, TotaoDate, dateEnd, If(toMonth = KessanTsuki, "1", "0"), basicShohizeiCalcMethodKbn, "1")
+                    DivideJudgementWorkAddRow(DivideJudgementWork, 2, TotaoDate, dateEnd, If(toMonth = KessanTsuki, "1", "0"), If(basicShohizeiCalcMethodKbn.Equals("1"), "0", basicShohizeiCalcMethodKbn), "1")
                 End If
             ElseIf (TotaoDate < RegistrationDate) AndAlso (RegistrationDate <= dateEnd) Then
                 ' When registration falls after TotaoDate within the period, three rows result:
