@@ -1434,11 +1434,10 @@ Partial Public Class ZaiShShohizeiCalcLogic
                 .Fhyo1_1Kingaku1D = Math.RoundDown(DenpyoCalcMap(totalShohizeiDenpyoKeKKaInfoData, "10A,11A,12A,13A,14A,15A,16A", zeiritsuKubun) * 100 / ZeirigakuKeisanBunbo, 0) _
                                   + DenpyoCalcMap(totalShohizeiDenpyoKeKKaInfoData, "10B,11B,12B,13B,14B,15B,16B", zeiritsuKubun)
             ElseIf ZeiHoho.Equals("2") Then
-                ' Under method "2" the quotient is assigned without RoundDown.
-                ' Fhyo1_1Kingaku2D reads it later, so the fraction only disappears in that
-                ' block's RoundDownUnder1000. Fhyo1_1Kingaku1_1D below truncates the same
+                ' Under method "2" the quotient is truncated, as in the other base lines.
+                ' Fhyo1_1Kingaku2D reads it later. Fhyo1_1Kingaku1_1D below truncates the same
                 ' quotient.
-                .Fhyo1_1Kingaku1D = DenpyoCalcMap(totalShohizeiDenpyoKeKKaInfoData, "10A,10B,10C,11A,11B,11C,12A,12B,12C,13A,13B,13C,14A,14B,14C,15A,15B,15C,16A,16B,16C", zeiritsuKubun) * 100 / ZeirigakuKeisanBunbo
+                .Fhyo1_1Kingaku1D = Math.RoundDown(DenpyoCalcMap(totalShohizeiDenpyoKeKKaInfoData, "10A,10B,10C,11A,11B,11C,12A,12B,12C,13A,13B,13C,14A,14B,14C,15A,15B,15C,16A,16B,16C", zeiritsuKubun) * 100 / ZeirigakuKeisanBunbo, 0)
             ElseIf ZeiHoho.Equals("3") Then
                 .Fhyo1_1Kingaku1D = DenpyoCalcMap(totalShohizeiDenpyoKeKKaInfoData, "10B,11B,12B,13B,14B,15B,16B,10D,11D,12D,13D,14D,15D,16D", zeiritsuKubun)
             End If
@@ -1498,9 +1497,9 @@ Partial Public Class ZaiShShohizeiCalcLogic
                 .Fhyo1_1Kingaku2D = Math.RoundDown(RoundDownUnder1000(DenpyoCalcMap(totalShohizeiDenpyoKeKKaInfoData, "10A,11A,12A,13A,14A,15A,16A", zeiritsuKubun) * 100 / ZeirigakuKeisanBunbo) _
                                                    * (ZeiritsuPercent * 0.01D), 0)
             ElseIf ZeiHoho.Equals("2") Then
-                ' Reads Fhyo1_1Kingaku1D, which method "2" stores as an unrounded quotient.
-                ' RoundDownUnder1000 here is the only rounding that value gets before it is
-                ' taxed, and this block must run after the 1D block.
+                ' Reads Fhyo1_1Kingaku1D, which method "2" stores as a truncated quotient.
+                ' RoundDownUnder1000 is applied before it is taxed, and this block must run
+                ' after the 1D block.
                 .Fhyo1_1Kingaku2D = Math.RoundDown(RoundDownUnder1000(.Fhyo1_1Kingaku1D) * (ZeiritsuPercent * 0.01D), 0)
             ElseIf ZeiHoho.Equals("3") Then
                 .Fhyo1_1Kingaku2D = 0
