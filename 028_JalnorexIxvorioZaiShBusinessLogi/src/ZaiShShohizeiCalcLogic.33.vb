@@ -238,7 +238,7 @@ ByVal zaiDivideJudgementData As CZaiDivideJudgementData.C_ZaiDivideJudgementRow
                 End Select
 
                 '小計対象の課税区分の場合
-                If IsShokeiTargetKazeiKubunVR051(kazeiKubun) Then
+                If IsShokeiTargetKazeiKubunVR051(.ZeiritsuKbn) Then
                     ' Only the two Sonota amounts are accumulated. The subtotal takes a row
                     ' only when IsShokeiTargetKazeiKubunVR051 accepts it.
                     shokeiSonotaShohizei += .JigyoBunrui_SonotaShohizei
