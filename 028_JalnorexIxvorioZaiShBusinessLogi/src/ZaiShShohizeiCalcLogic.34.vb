@@ -503,11 +503,11 @@ Partial Public Class ZaiShShohizeiCalcLogic
         ' table must hold at least one row. Later rows are ignored.
         Dim is5okuOver As Boolean = InstanceUtil.ExcuteInstanceMethod(shz, "Check5OkuOver", _
                                                                       shohizeiUserContext, _
-                                                                      shinkokushoIppanData(0)("ShinkokushoKbn"), _
-                                                                      shinkokushoIppanData(0)("FromChukanShinkokuKikan"), _
-                                                                      shinkokushoIppanData(0)("ToChukanShinkokuKikan"), _
-                                                                      shinkokushoIppanData(0)("FromKazeiKikan"), _
-                                                                      shinkokushoIppanData(0)("ToKazeiKikan"), _
+                                                                      shinkokushoIppanData.Rows(0)("ShinkokushoKbn"), _
+                                                                      shinkokushoIppanData.Rows(0)("FromChukanShinkokuKikan"), _
+                                                                      shinkokushoIppanData.Rows(0)("ToChukanShinkokuKikan"), _
+                                                                      shinkokushoIppanData.Rows(0)("FromKazeiKikan"), _
+                                                                      shinkokushoIppanData.Rows(0)("ToKazeiKikan"), _
                                                                       komoku1Kingaku, _
                                                                       komoku2Kingaku, _
                                                                       menzeiuriage)
