@@ -142,7 +142,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
         Public Sub C_ZaiShohizeiUchiwakeInfoテーブルマージ(ByVal 消費税内訳元 As CZaiShohizeiUchiwakeInfoData.C_ZaiShohizeiUchiwakeInfoRow)
             Me.消費税内訳作成 = Nothing
             ' At year 0 the lookup reads 消費税内訳集計データM's own year-0 table rather than ワーク. The
-            ' row found there is what gets copied below.
+            ' copy below is taken from 消費税内訳元 itself.
             If Me.第N年度 = 0 Then
                 Me.消費税内訳作成 = (From 消費税内訳 In Me.消費税内訳集計データM.CZaiShohizeiUchiwakeInfoData(Me.第N年度).C_ZaiShohizeiUchiwakeInfo
                 Where 消費税内訳.ShohizeiUchiwakeID = 消費税内訳元.ShohizeiUchiwakeID AndAlso
@@ -167,9 +167,8 @@ Partial Public Class ZaiShShohizeiCalcLogic
             ' those copies, so year 0 must run first. Otherwise the year-0 copy lands beside a
             ' row with the same key instead of being added into it.
             If Me.第N年度 = 0 Then
-                ' The copy is the first year-0 row with the same key, which need not be 消費税内訳元
-                ' itself.
-                Me.消費税内訳ワーク.C_ZaiShohizeiUchiwakeInfo.ImportRow(Me.消費税内訳作成)
+                ' The copy is 消費税内訳元 itself, whichever year-0 row shares its key.
+                Me.消費税内訳ワーク.C_ZaiShohizeiUchiwakeInfo.ImportRow(消費税内訳元)
             Else
                 ' Unlike C_ZaiShohizeiUchiwakeInfoテーブルマージ2, this method leaves 消費税内訳元 in its
                 ' source table.
@@ -229,7 +228,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
             End If
 
             If Me.第N年度 = 0 Then
-                Me.消費税内訳ワーク.C_ZaiShohizeiUchiwakeInfo.ImportRow(Me.消費税内訳作成)
+                Me.消費税内訳ワーク.C_ZaiShohizeiUchiwakeInfo.ImportRow(消費税内訳元)
             Else
                 ' A later year adds into the ワーク row with the same five-column key. A row with
                 ' no match is appended, and the source row stays where it is.
