@@ -303,8 +303,8 @@ Partial Public Class ZaiShShohizeiCalcLogic
 
     shohizeiCalcInfoData.Shz10PerKazeihyojunDs = honsokuCalcResult.Shz10PerKazeihyojunDs
     shohizeiCalcInfoData.Shz10PerT05x01xDs = honsokuCalcResult.Shz10PerT05x01xDs
-    shohizeiCalcInfoData.Shz10PerT05x02xDs = honsokuCalcResult.Shz10PerT05x01xDs
-    shohizeiCalcInfoData.Shz10PerT05x03xDs = honsokuCalcResult.Shz10PerT05x01xDs
+    shohizeiCalcInfoData.Shz10PerT05x02xDs = honsokuCalcResult.Shz10PerT05x02xDs
+    shohizeiCalcInfoData.Shz10PerT05x03xDs = honsokuCalcResult.Shz10PerT05x03xDs
     'VR030追加（20150106）
     shohizeiCalcInfoData.ShzVR030Fuhyo13Ds = honsokuCalcResult.ShzVR030Fuhyo13Ds
     shohizeiCalcInfoData.ShzVR030Fuhyo21Ds = honsokuCalcResult.ShzVR030Fuhyo21Ds
