@@ -183,6 +183,7 @@ Public Class ZaiShZeigakuAfter201910OutputCreateLogic
         ' and relabels the main return.
         If shohizeiShinkokushoYosikiKbn <> ZaiShConst.ShinkokushoYoshikiKbn.Bunkatsu_Kojin AndAlso _
            shohizeiShinkokushoYosikiKbn <> ZaiShConst.ShinkokushoYoshikiKbn.Bunkatsu_Hojin AndAlso _
+           HasRecordCheck(shShohizeiCalcInfoDs.ShzBaseDs) AndAlso _
             NullReplace.NBool(shShohizeiCalcInfoDs.ShzBaseDs.Tables(0).Rows(0).Item("NiwaritokureiKbn")) Then
             niwaritokureiOutputKbn = True
         End If
@@ -864,7 +865,7 @@ Public Class ZaiShZeigakuAfter201910OutputCreateLogic
                 ' the client's fiscal year, both ends included, and the period ends before
                 ' that date. NRegistrationDate is the null check; RegistrationDate supplies
                 ' the value compared.
-                If ZaiKikanDt < komonsakiInvoiceInfoRow(0).RegistrationDate Then
+                If ZaiKikanDt < komonsakiInvoiceInfoRow(0).RegistrationDate AndAlso komonsakiEarlyShohizeiInfoRow.Length <> 0 Then
                     fukugouOutputKbn = True
                 End If
             End If
@@ -1412,7 +1413,7 @@ Public Class ZaiShZeigakuAfter201910OutputCreateLogic
         ' 縦計
         'サブシステム20191001修正　課税売上げ縦計
         tmpJigyoBunruiInfoRow = CType(jigyoBunruiHashtable(SyokeiP3), CZaiJigyoBunruiCalcKekkaInfo2Data.C_ZaiJigyoBunruiCalcKekkaInfo2Row)
-        row.ShohizeiGokeiX = tmpJigyoBunruiInfoRow.GokeiShouhizei
+        row.ShohizeiGokeiX = If(tmpJigyoBunruiInfoRow Is Nothing, Decimal.Zero, tmpJigyoBunruiInfoRow.GokeiShouhizei)
         tmpJigyoBunruiInfoRow = Nothing
 
         If row.UriageGokeiX = Decimal.Zero Then
@@ -2059,7 +2060,11 @@ Public Class ZaiShZeigakuAfter201910OutputCreateLogic
         Else
             Dim tmpJigyoBunruiXInfoRow2 As CZaiJigyoBunruiCalcKekkaInfo2Data.C_ZaiJigyoBunruiCalcKekkaInfo2Row
             tmpJigyoBunruiXInfoRow2 = CType(jigyoBunruiHashtable(SyokeiP3), CZaiJigyoBunruiCalcKekkaInfo2Data.C_ZaiJigyoBunruiCalcKekkaInfo2Row)
-            row.ShohizeiGokeiX = tmpJigyoBunruiXInfoRow2.GokeiShouhizei
+            If tmpJigyoBunruiXInfoRow2 Is Nothing Then
+                row.SetShohizeiGokeiXNull()
+            Else
+                row.ShohizeiGokeiX = tmpJigyoBunruiXInfoRow2.GokeiShouhizei
+            End If
             tmpJigyoBunruiXInfoRow2 = Nothing
         End If
 
