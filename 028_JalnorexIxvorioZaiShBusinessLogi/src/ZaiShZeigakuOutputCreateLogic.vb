@@ -928,7 +928,7 @@ Public Class ZaiShZeigakuOutputCreateLogic
         ' flgWariai becomes True only when KazeiUriagedaka + YushutuUriagedaka is 500,000,000
         ' or less and Kingaku4D / Kingaku7D is at least 0.95. Example: 9,600,000 / 10,000,000
         ' = 0.96. A zero Kingaku7D leaves it False instead of dividing.
-        If (tokiShohizeigakuRow(0).KazeiUriagedaka + tokiShohizeigakuRow(0).YushutuUriagedaka) <= 500000000 Then
+        If tokiShohizeigakuRow.Length > 0 AndAlso (tokiShohizeigakuRow(0).KazeiUriagedaka + tokiShohizeigakuRow(0).YushutuUriagedaka) <= 500000000 Then
             If yoshiKbn < "2" Then
                 If flgFhyo22_2 Then
                     With ShznghyoTableFhyo22_2.Tables(0).Rows(0)
