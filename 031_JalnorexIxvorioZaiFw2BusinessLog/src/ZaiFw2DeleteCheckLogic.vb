@@ -323,7 +323,7 @@ Public Class ZaiFw2DeleteCheckLogic
         ' The receipt, deposit/withdrawal and bank mappings and the fintech info row are
         ' consulted only when the first basic-info row has FintechShiyoKbn set. Otherwise the
         ' subsidiary account passes after the temporary-voucher check.
-        If (inputBasicInfoData.M_ZaiBasicInfo(0).FintechShiyoKbn) Then
+        If (inputBasicInfoData.M_ZaiBasicInfo.Count <> 0 AndAlso inputBasicInfoData.M_ZaiBasicInfo(0).FintechShiyoKbn) Then
 
             '財務Fintechマッピング(領収)データアクセスオブジェクトのインスタンス化
             Dim zaiFintechMappingReceiptDac As ZaiFintechMappingReceiptDac = New ZaiFintechMappingReceiptDac
@@ -556,7 +556,7 @@ Public Class ZaiFw2DeleteCheckLogic
         Dim zaiBasicInfoData1 As ZaiBasicInfoData = DirectCast(New ZaiBasicInfoDac().SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0), ZaiBasicInfoData)
         ' The mapping and fintech-info checks run only when the first basic-info row has
         ' FintechShiyoKbn set.
-        If (zaiBasicInfoData1.M_ZaiBasicInfo(0).FintechShiyoKbn) Then
+        If (zaiBasicInfoData1.M_ZaiBasicInfo.Count <> 0 AndAlso zaiBasicInfoData1.M_ZaiBasicInfo(0).FintechShiyoKbn) Then
             '財務Fintechマッピング(領収)データアクセスオブジェクトのインスタンス化
             Dim zaiFintechMappingReceiptDac As ZaiFintechMappingReceiptDac = New ZaiFintechMappingReceiptDac
             '科目の存在チェック
@@ -702,7 +702,7 @@ Public Class ZaiFw2DeleteCheckLogic
                     ' Basic info is read again for each department in the list, and its
                     ' FintechShiyoKbn decides whether that department's mapping checks run.
                     Dim inputBasicInfoData As ZaiBasicInfoData = DirectCast(New ZaiBasicInfoDac().SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0), ZaiBasicInfoData)
-                    If inputBasicInfoData.M_ZaiBasicInfo(0).FintechShiyoKbn Then
+                    If inputBasicInfoData.M_ZaiBasicInfo.Count <> 0 AndAlso inputBasicInfoData.M_ZaiBasicInfo(0).FintechShiyoKbn Then
                         '財務Fintechマッピング(領収)データアクセスオブジェクトのインスタンス化
                         Dim zaiFintechMappingReceiptDac As ZaiFintechMappingReceiptDac = New ZaiFintechMappingReceiptDac
                         '部門の存在チェック
