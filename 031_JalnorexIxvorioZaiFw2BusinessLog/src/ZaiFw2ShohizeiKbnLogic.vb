@@ -79,12 +79,15 @@ Public Class ZaiFw2ShohizeiKbnLogic
             '初回時の呼出の場合
             If setFlg = False OrElse
                jimushoID <> userContext.JimushoID OrElse
-               naibuID <> userContext.Komonsaki.NaibuID Then
+               naibuID <> userContext.Komonsaki.NaibuID OrElse
+               kanjoKamoku Is Nothing OrElse hojoKamoku Is Nothing OrElse bumonInfo Is Nothing OrElse
+               zeiritsuDs Is Nothing OrElse komonsakiEarlyShohizeiDs Is Nothing Then
 
                 ' setFlg, jimushoID and naibuID are shared with IsShiwakeKazeiKbnError2,
                 ' GetShiwakeShohizeiKbnDefaultDBLess2 and IsShiwakeKazeiKbnErrorDBLess2.
                 ' Whichever of them runs first for an office and client sets the flag, and the
-                ' others then skip their own loading until the office or client changes.
+                ' others then skip their own loading until the office or client changes; this
+                ' method also reloads when any of its cached sets is missing.
                 setFlg = True
                 jimushoID = userContext.JimushoID
                 naibuID = userContext.Komonsaki.NaibuID
@@ -662,7 +665,8 @@ Public Class ZaiFw2ShohizeiKbnLogic
             '初回時の呼出の場合
             If setFlg = False OrElse
                jimushoID <> userContext.JimushoID OrElse
-               naibuID <> userContext.Komonsaki.NaibuID Then
+               naibuID <> userContext.Komonsaki.NaibuID OrElse
+               kanjoKamoku Is Nothing OrElse hojoKamoku Is Nothing Then
 
                 setFlg = True
                 jimushoID = userContext.JimushoID
@@ -704,6 +708,9 @@ Public Class ZaiFw2ShohizeiKbnLogic
                 ' Only the account and hojo tables are loaded on this path.
                 kanjoKamoku = New ZaiKanjoKamokuDac().SelectInfo(jimushoID, naibuID)
                 hojoKamoku = New ZaiHojoKamokuDac().SelectInfo(jimushoID, naibuID)
+                bumonInfo = Nothing
+                zeiritsuDs = Nothing
+                komonsakiEarlyShohizeiDs = Nothing
 
             End If
 
@@ -1031,6 +1038,11 @@ Public Class ZaiFw2ShohizeiKbnLogic
 
             '仮受消費税勘定科目内部コード取得
             kariukeShohizeiNaibuCode = kariukeShohizeiNaibuID
+            kanjoKamoku = Nothing
+            hojoKamoku = Nothing
+            bumonInfo = Nothing
+            zeiritsuDs = Nothing
+            komonsakiEarlyShohizeiDs = Nothing
             '仮払消費税勘定科目内部コード取得
             karibaraiShohizeiNaibuCode = karibaraiShohizeiNaibuID
 
@@ -1960,8 +1972,8 @@ Public Class ZaiFw2ShohizeiKbnLogic
                     Dim kashiSeikyuControlInfo As ZaiFwSeikyuKbnData = seikyuKbnData.FirstOrDefault(
                         Function(x) x.ControlKbn = kashiSeikyuMasterInfo.ControlKbn AndAlso
                                     x.Remarks = kashiSeikyuMasterInfo.Remarks AndAlso
-                                    ((kashiSeikyuMasterInfo.UseOutSide <= #12/31/9998# AndAlso x.UseOutSide = kashiSeikyuMasterInfo.UseOutSide) OrElse
-                                     kashiSeikyuMasterInfo.UseOutSide < #12/31/9998#))
+                                    ((kashiSeikyuMasterInfo.UseOutSide = #12/31/9998# AndAlso x.UseOutSide = kashiSeikyuMasterInfo.UseOutSide) OrElse
+                                     kashiSeikyuMasterInfo.UseOutSide <> #12/31/9998#))
                     If kashiSeikyuControlInfo IsNot Nothing Then
                         Output.KashiSeikyuKbn = kashiSeikyuControlInfo.SeikyuKbn
                     Else
@@ -2092,6 +2104,11 @@ Public Class ZaiFw2ShohizeiKbnLogic
 
             kariukeShohizeiNaibuCode = kariukeShohizeiNaibuID
             karibaraiShohizeiNaibuCode = karibaraiShohizeiNaibuID
+            kanjoKamoku = Nothing
+            hojoKamoku = Nothing
+            bumonInfo = Nothing
+            zeiritsuDs = Nothing
+            komonsakiEarlyShohizeiDs = Nothing
 
             kariukeShohizeiEleKbn = New ArrayList
             karibaraiShohizeiEleKbn = New ArrayList
