@@ -262,7 +262,10 @@ Public Class ZaiFw2ZaimuInyoLogic
                             ' An account that is in both the expense and the tax range is left
                             ' out of hiyoGokei here and counted once, in hojinzeitoGokei
                             ' below.
-                            hojinzeitoRows = DirectCast(hojinzeitoKamoku.M_ZaiKanjoKamoku.Select("KamokuNaibuID = " & zandakaRow.KamokuNaibuID), ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow())
+                            hojinzeitoRows = New ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow() {}
+                            If hojinzeitoKamoku IsNot Nothing Then
+                                hojinzeitoRows = DirectCast(hojinzeitoKamoku.M_ZaiKanjoKamoku.Select("KamokuNaibuID = " & zandakaRow.KamokuNaibuID), ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow())
+                            End If
                             If hojinzeitoRows.Length <= 0 Then
                                 If shinkokuKbn = 2 Then
                                     zandaka = zandakaRow.Zandaka6
@@ -302,9 +305,9 @@ Public Class ZaiFw2ZaimuInyoLogic
             ' Created after the sort copy, so it is the last row of the output. Only Zandaka
             ' and KamokuHyojiName are set, and the code columns keep their defaults.
             kamokuInfoRow = kamokuInfoDataNew.C_ZaiInyoKamokuInfo.NewC_ZaiInyoKamokuInfoRow()
-            ' Each total already carries its sign from the loop. For example, shuekiGokei
-            ' 1000, hojinzeitoGokei -100 and hiyoGokei 600 give 1000 + (-100) - 600 = 300.
-            kamokuInfoRow.Zandaka = shuekiGokei + hojinzeitoGokei - hiyoGokei
+            ' Revenue is added, and expenses and taxes are subtracted. For example, shuekiGokei
+            ' 1000, hojinzeitoGokei 100 and hiyoGokei 600 give 1000 - 100 - 600 = 300.
+            kamokuInfoRow.Zandaka = shuekiGokei - hojinzeitoGokei - hiyoGokei
             kamokuInfoRow.KamokuHyojiName = "当期損益"
             kamokuInfoDataNew.C_ZaiInyoKamokuInfo.AddC_ZaiInyoKamokuInfoRow(kamokuInfoRow)
 
@@ -2149,6 +2152,10 @@ Public Class ZaiFw2ZaimuInyoLogic
                     tsukiRows = DirectCast(tsukisuExpansionData.TsukisuExpansionDs.C_ZaiTsukisuExpansion.Select("'" & checkRow.DenpyoDate & "' >= KikanFrom and KikanTo >= '" & checkRow.DenpyoDate & "'", "Tsuki"), CZaiTsukisuExpansionData.C_ZaiTsukisuExpansionRow())
                     ' The first period containing the date, ordered by Tsuki, decides. A
                     ' confirmed month returns 2.
+                    If tsukiRows.Length <= 0 Then
+                        result = 1
+                        Return result
+                    End If
                     If tsukiRows(0).KakuteiTsukiStatus Then
                         result = 2
                         Return result
