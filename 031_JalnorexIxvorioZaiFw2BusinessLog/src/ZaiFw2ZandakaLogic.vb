@@ -173,6 +173,7 @@ Public Class ZaiFw2ZandakaLogic
                        retkaisou = CType(dac.SelectInfoFw2BumonHojoKamokuZandakaJoin(userContext, kiKbn, bfBumonNaibuID), Fw2.Data.CZaiBumonHojoZandakaData)
                        ret.Merge(retkaisou)
                    Else    '部課管理など配下を持っている場合は、配下を再利用する
+                       retTemp = New Fw2.Data.CZaiBumonHojoZandakaData
                        bfResultBumon = bumonLogic.GetChildBumon(userContext, CInt(zandakaBumonNaibuID(i)), "0")
                        For j = 0 To bfResultBumon.M_CmmZaiKomonsakiBumonInfo.Count - 1
                            bfBumonNaibuID = bfResultBumon.M_CmmZaiKomonsakiBumonInfo(j).BumonNaibuID
