@@ -167,9 +167,22 @@ Partial Public Class ZaiTransferLogic
                                                          , String.Format("KiKbn={0}", "1") _
                                                          , "SetteiKbn", drTargetMaster.Item("SetteiKbn") _
                                                          )
-                    ' A period-2 row with no period-1 row for the same SetteiKbn leaves
-                    ' drKariJikko empty, and the index below throws IndexOutOfRangeException.
+                    ' A period-2 row with no period-1 row for the same SetteiKbn gets a new
+                    ' period-1 row, as in the cash-flow table.
                     Dim drKariJikko() As DataRow = .M_ZaiZenshaNinzu.Select(filter)
+                    If 0 = drKariJikko.Length Then
+                        Dim srcDr As Zai.Fw.Data.ZaiZenshaNinzuData.M_ZaiZenshaNinzuRow = DirectCast(drTargetMaster, Zai.Fw.Data.ZaiZenshaNinzuData.M_ZaiZenshaNinzuRow)
+                        Dim newDr As Zai.Fw.Data.ZaiZenshaNinzuData.M_ZaiZenshaNinzuRow = .M_ZaiZenshaNinzu.NewM_ZaiZenshaNinzuRow
+                        newDr.JimushoID = srcDr.JimushoID
+                        newDr.NaibuID = srcDr.NaibuID
+                        newDr.KiKbn = "1"
+                        newDr.SetteiKbn = srcDr.SetteiKbn
+                        For m As Integer = 1 To 13
+                            newDr(String.Format("Tsuki{0}", m)) = 0
+                        Next
+                        .M_ZaiZenshaNinzu.AddM_ZaiZenshaNinzuRow(newDr)
+                        drKariJikko = New DataRow() {newDr}
+                    End If
 
                     For tsuki As Integer = 1 To 13
                         ' Every period-1 month, Tsuki13 included, takes period 2's Tsuki13,
