@@ -574,7 +574,7 @@ hozon:
                     searchKey.Append(" AND HyoKbn = ")
                     searchKey.Append(zaiKessanshoHikakuRow.HyoKbn)
 
-                    Dim zaiKessanShoSearchRows() As DataRow
+                    Dim zaiKessanShoSearchRows() As DataRow = New DataRow() {}
                     If zaiKessanshoResultData.KessanshoShiji.ExcelOutputKbn = True _
                         OrElse (zaiKessanshoResultData.KessanshoShiji.ExcelOutputKbn = False AndAlso zaiKessanshoResultData.OutputStyleDs.M_ZaiOutputStyle(0).HikakuKessanYoshiShuruiKbn.Equals("1")) Then
                         zaiKessanShoSearchRows = zaiKessanshoHikakuData.C_ZaiKessanshoZandaka.Select(searchKey.ToString)
