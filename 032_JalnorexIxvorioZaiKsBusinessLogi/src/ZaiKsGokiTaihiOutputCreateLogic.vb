@@ -510,12 +510,12 @@ Public Class ZaiKsGokiTaihiOutputCreateLogic
 
                             ' Every period table must hold a row for this account. An empty
                             ' select fails on index 0.
-                            currentKamokuDataRows(nendoNo) = kamokuZandakaRows(0)
 
-                            ' SetKamokuSeifuKbn writes into the row that Select returned, and
-                            ' that row is the one held in kamokuZandakaData(nendoNo), not a
-                            ' copy. Any later read of this account's row within this call sees
-                            ' the flipped amounts.
+                            ' SetKamokuSeifuKbn writes into a detached copy of the row that
+                            ' Select returned, so the row held in kamokuZandakaData(nendoNo)
+                            ' keeps its stored amounts for later months.
+                            currentKamokuDataRows(nendoNo) = kamokuZandakaData(nendoNo).C_ZaiKamokuZandaka.NewC_ZaiKamokuZandakaRow
+                            currentKamokuDataRows(nendoNo).ItemArray = kamokuZandakaRows(0).ItemArray
                             SetKamokuSeifuKbn(currentKamokuDataRows(nendoNo), dozokuiChohyoKamokuTaiyoRecords, tsukiNo)
                         Next
                     ElseIf 1 < selectedKamokuRows.Length Then
@@ -552,16 +552,15 @@ Public Class ZaiKsGokiTaihiOutputCreateLogic
 
                         Next
 
-                        ' After a group is summed, every order row with this GyoRenban is
-                        ' excluded from the later lookups of this month. The other members of
-                        ' the group then find no rows, set kaipageFlg and print nothing, so
-                        ' the group appears as one line. The exclusion matches on GyoRenban
-                        ' alone, so it also hides rows of another HyoKbn that carry the same
-                        ' number.
+                        ' After a group is summed, every order row with this GyoRenban and
+                        ' HyoKbn is excluded from the later lookups of this month. The other
+                        ' members of the group then find no rows, set kaipageFlg and print
+                        ' nothing, so the group appears as one line. Rows of another HyoKbn
+                        ' that carry the same number are not affected.
                         If selectedKamokuRows.Length > 0 Then
 
                             ' 集計済みの行を以降の抽出から除く
-                            sonzaiFlg = sonzaiFlg & " AND NOT (GyoRenban = " & selectedKamokuRows(0).GyoRenban & ")"
+                            sonzaiFlg = sonzaiFlg & " AND NOT (GyoRenban = " & selectedKamokuRows(0).GyoRenban & " AND HyoKbn = " & selectedKamokuRows(0).HyoKbn & ")"
 
                         End If
 
