@@ -914,6 +914,8 @@ Again:      row = bunsekihyoData.C_ZaiKsBunsekihyo.NewC_ZaiKsBunsekihyoRow()
                     meisaiCSCFBunsekihyoRow.HyojiName = Replace(Replace(chohyoOrderRow.ShiteiHyojiNameH, " ", ""), "　", "")
                 End If
                 meisaiCSCFBunsekihyoRow.SetKamokuCodeNull()
+                targetKamokuZandakaRows2 = Nothing
+                targetKamokuZandakaRows = Nothing
 
                 targetGokeiKamokuZandakaRows2 = DirectCast(GokeiZandakaDataZenki.C_ZaiGokeiKamokuZandaka.Select(String.Format("GokeiNaibuID = {0}", _
                                                                                                                                   chohyoOrderRow.InyoKamokuNaibuID), _
