@@ -110,6 +110,7 @@ Public Class ZaiKsKinyuKakudukeOutputCreateLogic
             End If
             ZenkiFromTsukisu = FromTsukisu
             ToTsukisu = outputTsukisu
+            isZenzenKi = False
 
         Else
             '上期を対象とした場合 前々期のデータも集計する
