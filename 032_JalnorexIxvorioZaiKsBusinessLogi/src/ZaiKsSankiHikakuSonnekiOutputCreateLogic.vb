@@ -1290,25 +1290,27 @@ Public Class ZaiKsSankiHikakuSonnekiOutputCreateLogic
 
             If GokeiRow.TotalSeifuKbn.Equals(SeihuKbnM) Then
 
-                ' The factor starts at 1, and an account whose TotalSeifuKbn is M sets it to
-                ' -1. Every amount added below, and every in-place write above, is multiplied
+                ' The factor is 1, and an account whose TotalSeifuKbn is M sets it to
+                ' -1. Every amount added below is multiplied
                 ' by this current value.
                 yakuwariSettei = -1
+            Else
+                yakuwariSettei = 1
             End If
 
             '発生額（借方）
             GokeiRow.Item("KarikataHasseiGaku" & tsukisu.ToString & "KessanNashi") = _
-                NullReplace.NDec(GokeiRow.Item("KarikataHasseiGaku" & tsukisu.ToString & "KessanNashi")) * yakuwariSettei
+                NullReplace.NDec(GokeiRow.Item("KarikataHasseiGaku" & tsukisu.ToString & "KessanNashi"))
             '発生額（貸方）
             GokeiRow.Item("KashikataHasseiGaku" & tsukisu.ToString & "KessanNashi") = _
-                NullReplace.NDec(GokeiRow.Item("KashikataHasseiGaku" & tsukisu.ToString & "KessanNashi")) * yakuwariSettei
+                NullReplace.NDec(GokeiRow.Item("KashikataHasseiGaku" & tsukisu.ToString & "KessanNashi"))
 
             '発生額（借方）
             GokeiRow.Item("KarikataHasseiGaku" & tsukisu.ToString) = _
-                NullReplace.NDec(GokeiRow.Item("KarikataHasseiGaku" & tsukisu.ToString)) * yakuwariSettei
+                NullReplace.NDec(GokeiRow.Item("KarikataHasseiGaku" & tsukisu.ToString))
             '発生額（貸方）
             GokeiRow.Item("KashikataHasseiGaku" & tsukisu.ToString) = _
-                NullReplace.NDec(GokeiRow.Item("KashikataHasseiGaku" & tsukisu.ToString)) * yakuwariSettei
+                NullReplace.NDec(GokeiRow.Item("KashikataHasseiGaku" & tsukisu.ToString))
 
             ' Opening balances are added without the factor. All month columns 1 to 13, with
             ' and without closing entries, are multiplied by it, so the summed row has the
@@ -1494,7 +1496,7 @@ Public Class ZaiKsSankiHikakuSonnekiOutputCreateLogic
             nextnum = i + 1
             ' Within a single month, a line takes the next line's rule-line kind when the next
             ' one is larger. For example, 0 followed by 2 becomes 2.
-            If nextnum < count AndAlso _
+            If nextnum <= count AndAlso _
                 meisaiData.C_ZaiSankiHikakuSonnekiMeisai(i).Tsukisu = meisaiData.C_ZaiSankiHikakuSonnekiMeisai(nextnum).Tsukisu AndAlso _
                 meisaiData.C_ZaiSankiHikakuSonnekiMeisai(i).KasenKbn < meisaiData.C_ZaiSankiHikakuSonnekiMeisai(nextnum).KasenKbn Then
 
