@@ -314,10 +314,14 @@ Public Class ZaiKsTaishakuSonekiSuiihyoOutputCreateLogic
                         If isTaishaku = False Then
                             '予算
                             Dim targetYosanData As CZaiKamokuYosanData.C_ZaiKamokuYosanRow = CType(yosanKamokuData.C_ZaiKamokuYosan.FindByKamokuNaibuID(targetZandaka.KamokuNaibuID), CZaiKamokuYosanData.C_ZaiKamokuYosanRow)
-                            targetDataRow = NewTaiSonDataRow(targetYosanDataTable, addNumber, targetSettingRow, targetYosanData.KamokuCode, targetYosanData.HyojiName, False)
-                            For kai As Integer = 1 To 12
-                                targetDataRow("Kingaku" & kai) = NullReplace.NDec(targetYosanData("YosanGaku" & kai))
-                            Next
+                            If targetYosanData Is Nothing Then
+                                targetDataRow = NewTaiSonDataRow(targetYosanDataTable, addNumber, targetSettingRow, targetZandaka.KamokuCode, targetZandaka.KamokuHyojiName, False)
+                            Else
+                                targetDataRow = NewTaiSonDataRow(targetYosanDataTable, addNumber, targetSettingRow, targetYosanData.KamokuCode, targetYosanData.HyojiName, False)
+                                For kai As Integer = 1 To 12
+                                    targetDataRow("Kingaku" & kai) = NullReplace.NDec(targetYosanData("YosanGaku" & kai))
+                                Next
+                            End If
                             targetYosanDataTable.C_ZaiTaishakuSonekiSuiihyo.AddC_ZaiTaishakuSonekiSuiihyoRow(targetDataRow)
                         End If
                         addNumber = addNumber + 1
@@ -421,9 +425,11 @@ Public Class ZaiKsTaishakuSonekiSuiihyoOutputCreateLogic
                                     targetDataYosanRow.HyojiName = targetSettingRow.ShiteiName.Replace(" ", "")
                                 End If
                             End If
-                            For kai As Integer = 1 To 12
-                                targetDataYosanRow("Kingaku" & kai) = NullReplace.NDec(targetDataYosanRow("Kingaku" & kai)) + (NullReplace.NDec(targetYosanGokeiData("YosanGaku" & kai))) * If(targetGokeiZandaka.KariKashiKbn.Equals(tokuteiKariKashiKbn), 1, -1)
-                            Next
+                            If Not targetYosanGokeiData Is Nothing Then
+                                For kai As Integer = 1 To 12
+                                    targetDataYosanRow("Kingaku" & kai) = NullReplace.NDec(targetDataYosanRow("Kingaku" & kai)) + (NullReplace.NDec(targetYosanGokeiData("YosanGaku" & kai))) * If(targetGokeiZandaka.KariKashiKbn.Equals(tokuteiKariKashiKbn), 1, -1)
+                                Next
+                            End If
                         End If
 
                     Next
