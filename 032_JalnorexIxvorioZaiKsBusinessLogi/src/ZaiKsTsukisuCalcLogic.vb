@@ -41,8 +41,8 @@ Public Class ZaiKsTsukisuCalcLogic
             ' Both bounds are inclusive. If periods overlap, the first row in table order
             ' wins.
             If _shunoRow.KikanFrom <= checkdate AndAlso checkdate <= _shunoRow.KikanTo Then
-                ' The row's Tsuki value is returned, not its position in the table.
-                tsukisu = _shunoRow.Tsuki
+                ' The row's Tsukisu value is returned, not its position in the table.
+                tsukisu = _shunoRow.Tsukisu
                 Exit For
             End If
         Next _shunoRow
