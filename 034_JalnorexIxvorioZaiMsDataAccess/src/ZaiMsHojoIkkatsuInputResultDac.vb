@@ -66,7 +66,7 @@ Public Class ZaiMsHojoIkkatsuInputResultDac
 
                 '補助情報の更新
                 Dim zaiHojoKamokuDac As New ZaiHojoKamokuDac
-                If (Not resultData.ZaiHojoZandakaData Is Nothing) Then
+                If (Not resultData.ZaiHojoKamokuData Is Nothing) Then
                     zaiHojoKamokuDac.InsertInfo( _
                         DirectCast(resultData.ZaiHojoKamokuData, ZaiHojoKamokuData), _
                         con, trans, userContext.SubSystemVersion, userContext.User.UserID)
