@@ -83,8 +83,8 @@ Public Class ZaiMsNenkanYosanInputResultDac
                     If yosanData IsNot Nothing Then
                         yosanDac.UpdateInfo( _
                             yosanData, _
-                            Nothing, _
-                            Nothing, _
+                            cn, _
+                            tran, _
                             Nothing, _
                             "" _
                         )
