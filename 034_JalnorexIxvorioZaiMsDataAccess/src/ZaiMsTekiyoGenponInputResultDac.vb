@@ -116,8 +116,8 @@ Public Class ZaiMsTekiyoGenponInputResultDac
                                            userContext.JimushoID, _
                                            resultData.KamokuTaikeiNaibuID, _
                                            resultData.UpdateKamokuNaibuID, _
-                                           Nothing, _
-                                           Nothing, _
+                                           cn, _
+                                           tran, _
                                            Nothing _
                                            )
                     End With
