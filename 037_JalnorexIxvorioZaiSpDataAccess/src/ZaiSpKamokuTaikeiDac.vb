@@ -129,7 +129,7 @@ Public Class ZaiSpKamokuTaikeiDac
             Else
 
                 '# データ取得実行(※トランザクション)
-                data = Me.ExecSelect(con, trans, sqlText.ToString(), params, AddressOf GetZaiMaxDispNumSet, dataVersion)
+                data = Me.ExecSelect(con, trans, sqlText.ToString(), params, AddressOf GetZaiKamokuTaikeiDataSet, dataVersion)
 
             End If
 
