@@ -208,6 +208,7 @@ Public Class ZaiSpShiwakeDataImportResultDac : Inherits ZaiDacBase
         Dim updTsuki As Integer
 
         Dim strTargetMonth As String
+        Dim committed As Boolean = False
         Try
             '勘定科目情報 M_ZaiKanjoKamoku
             kanjoKamokuDac = New ZaiKanjoKamokuDac
@@ -451,6 +452,7 @@ Public Class ZaiSpShiwakeDataImportResultDac : Inherits ZaiDacBase
                 ' The commit comes before the reload below, so the reload sees the new
                 ' vouchers with their final serial numbers.
                 tran.Commit()
+                committed = True
                 ' After the commit, dataResult.ZaiShiwakeDenpyo is refreshed so the caller
                 ' gets the stored vouchers.
                 kanjoKamokuDac = Nothing
@@ -469,7 +471,9 @@ Public Class ZaiSpShiwakeDataImportResultDac : Inherits ZaiDacBase
                                                                            userContext.SubSystemVersion)
                 shiwakeDenpyoDac = Nothing
             Catch ex As Exception
-                tran.Rollback()
+                If Not committed Then
+                    tran.Rollback()
+                End If
                 Throw
             End Try
 
