@@ -140,7 +140,7 @@ Partial Public Class frmZaiGtMotochoOutput
         If furikaeMeisaiKbn AndAlso toTsukisu = KessanTsuki Then
             '[2015/07/17 変更　総勘定振替出力で当月の発生データがあったら出力　←　期末残が０でないデータを対象]
             '期末残高が０でない勘定科目があるか
-            For Each rw As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow In kanjoZandakaData.C_ZaiKamokuZandaka.Where(Function(i) i.KamokuNaibuID = KessanTsuki)
+            For Each rw As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow In kanjoZandakaData.C_ZaiKamokuZandaka.Select("HojoNaibuID IS NULL")
                 If NullReplace.NDec(rw(String.Format("Zandaka{0}{1}", KessanTsuki, kessanString))) <> 0 Then
                     HassekiFlg = True
                     Exit For
@@ -330,6 +330,10 @@ Partial Public Class frmZaiGtMotochoOutput
         Dim resultData As Global.Framework.Library.CSV.CsvSaveResultData
 
         resultData = csvUtility.SaveCsvEx(filename, csvFormat, dt)
+        If resultData.Result = False Then
+            UIUtil.ShowMessage(Me.UserContext, "Zai_Err_ExportCsvFileExclusion", "", "", "", "", "", "")
+            Exit Sub
+        End If
 
         '出力終了メッセージを表示して終了
         UIUtil.ShowMessage(Me.UserContext, "ID_Output_End", "", "", "", "", "", "")
