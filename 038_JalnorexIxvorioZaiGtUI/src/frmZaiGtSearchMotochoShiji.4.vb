@@ -40,7 +40,7 @@ Partial Public Class frmZaiGtSearchMotochoShiji
         End If
 
         If Not zeroValue2_Pattern1.Equals(Me.txtFromSearchDenpyoNumber.CalculateValue) _
-           AndAlso zeroValue2.Equals(Me.txtToSearchDenpyoNumber.Value) Then
+           AndAlso zeroValue2.Equals(Me.txtToSearchDenpyoNumber.CalculateValue) Then
             Me.txtToSearchDenpyoNumber.SetError()
             ShowMessage(Me.UserContext, "Zai_Err_DenpyoNumberZero")
             Me.txtToSearchDenpyoNumber.Focus()
