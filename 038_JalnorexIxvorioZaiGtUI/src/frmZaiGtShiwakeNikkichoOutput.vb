@@ -320,6 +320,9 @@ Public Class frmZaiGtShiwakeNikkichoOutput
             If csv.Checked Then
                 optSinglePage.Enabled = False
                 optMultiPage.Enabled = False
+            Else
+                optSinglePage.Enabled = True
+                optMultiPage.Enabled = True
             End If
 
 
