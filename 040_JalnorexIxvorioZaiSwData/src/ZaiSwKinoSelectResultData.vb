@@ -67,11 +67,11 @@ Public Class ZaiSwKinoSelectResultData
 #End Region
 
     Public Sub Dispose()
-        ' CmmKomonsakiInfo and ZaiZandakaPopupData must be set before this runs; if either is
-        ' Nothing the call throws and the lines after it never run.
+        ' CmmKomonsakiInfo and ZaiZandakaPopupData may still be Nothing here; each is disposed
+        ' only when it has been assigned.
         m_ZaiBasicInfo.Dispose()
         m_ZaiBunsanControl.Dispose()
-        m_CmmKomonsakiInfo.Dispose()
-        m_ZaiZandakaPopupData.Dispose()
+        If m_CmmKomonsakiInfo IsNot Nothing Then m_CmmKomonsakiInfo.Dispose()
+        If m_ZaiZandakaPopupData IsNot Nothing Then m_ZaiZandakaPopupData.Dispose()
     End Sub
 End Class
