@@ -159,6 +159,7 @@ Public Class ZaiSwMotochoHyojiShijiResultData
         Me.m_ZaiBasicInfo.Dispose()
         Me.m_ZaiKazeiKbn.Dispose()
         Me.m_ZaiMotoChoSearchPattern.Dispose()
+        If Me.m_ZaiKbnNameInfo IsNot Nothing Then Me.m_ZaiKbnNameInfo.Dispose()
 
         ' TokureiData is an auto-property that starts as Nothing, so it is checked before
         ' disposal.
