@@ -234,10 +234,13 @@ Public Class ZaiSwNikkeiHyoData
     ''' データクラスでメンバーにオブジェクトがあればこちらに追記して下さい
     ''' </remarks>
     Public Sub Dispose()
-        ' Both datasets can be Nothing because the class never creates them, so each one is
+        ' All three datasets can be Nothing because the class never creates them, so each one is
         ' checked before its Dispose call.
         If m_NikkeihyoOutputMeisaiData IsNot Nothing Then
             m_NikkeihyoOutputMeisaiData.Dispose()
+        End If
+        If m_KanjoKamokuData IsNot Nothing Then
+            m_KanjoKamokuData.Dispose()
         End If
         If m_BasicInfoData IsNot Nothing Then
             m_BasicInfoData.Dispose()
