@@ -274,9 +274,10 @@ Public Class ZaiSwVerifyResultData
         m_ZaiVerifyItemCheckSetteiData.Dispose()
         m_ZaiHojoKamokuData.Dispose()
 
-        ' TokureiData is an auto-property that stays Nothing until set, so it alone is checked
-        ' before disposal.
+        ' TokureiData and the early consumption-tax dataset may stay Nothing until set, so they
+        ' are checked before disposal.
         If TokureiData IsNot Nothing Then TokureiData.Dispose()
+        If _CmmKomonsakiEarlyShohizeiInfoData IsNot Nothing Then _CmmKomonsakiEarlyShohizeiInfoData.Dispose()
     End Sub
 #End Region
 
