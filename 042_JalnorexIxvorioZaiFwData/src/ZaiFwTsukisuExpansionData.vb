@@ -100,6 +100,8 @@ Public Class ZaiFwTsukisuExpansionData
 	''' </summary>
 	Public Sub Dispose()
 		' 月数拡張情報データセットの破棄
-		m_TsukisuExpansionDs.Dispose()
+		If m_TsukisuExpansionDs IsNot Nothing Then
+			m_TsukisuExpansionDs.Dispose()
+		End If
 	End Sub
 End Class
