@@ -748,6 +748,7 @@ Public Class ZaiHistoryMasterData
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
             Dim ds As ZaiHistoryMasterData = New ZaiHistoryMasterData()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = Global.System.Xml.Schema.XmlSchema.Namespace
             any1.MinOccurs = New Decimal(0)
             ' A MaxOccurs of Decimal.MaxValue is written out as unbounded, so any number of
             ' leading elements is allowed.
