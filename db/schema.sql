@@ -1986,7 +1986,7 @@ CREATE TABLE [M_ZaiCFKamokuGenpon] (
     [CFKamokuCode] nvarchar(20) NULL,
     [CFKamokuName] nvarchar(100) NULL,
     [MidashiMeisaiKbn] nvarchar(2) NULL,
-    [ShukeissakiCFKamokuNaibuID] int NULL,
+    [ShukeisakiCFKamokuNaibuID] int NULL,
     [MidashiCFKamokuNaibuID] int NULL,
     [BunsekiKbn] nvarchar(2) NULL,
     [RowVersion] timestamp,

@@ -521,7 +521,7 @@ Imports Jalnorex.Ixvorio.Zai.Cf.Data
         sql.Append("		,CFKamokuCode")
         sql.Append("		,CFKamokuName")
         sql.Append("		,MidashiMeisaiKbn")
-        sql.Append("		,ShukeissakiCFKamokuNaibuID")
+        sql.Append("		,ShukeisakiCFKamokuNaibuID")
         sql.Append("		,MidashiCFKamokuNaibuID")
         sql.Append("		,BunsekiKbn")
         sql.Append("        ,@LastUpdateUserID")
