@@ -133,6 +133,8 @@ Public Class ZaiCfCfChoseiKamokuDac
         sb.Append(" ON ")
         sb.Append(" ChoseiKamoku.JimushoID = Inyo.JimushoID ")
         sb.Append(" AND ChoseiKamoku.NaibuID = Inyo.NaibuID ")
+        sb.Append(" AND Inyo.ShikibetsuKamokuKbn = 3 ")
+        sb.Append(" AND ChoseiKamoku.ChoseiInputKbn = Inyo.ShosaiChoseiInputKbn ")
         sb.Append(" AND ChoseiKamoku.ChoseiKamokuNaibuID = Inyo.ShikibetsuKamokuNaibuID ")
 
         sb.Append(" WHERE Inyo.JimushoID = @JimushoID ")
