@@ -326,9 +326,6 @@ Public Class ZaiCfCfChoseiKamokuInyoSetteiDac
             ' [XK]データベースアクセスで例外が発生した場合。
             Throw New Pap05DBException("データベースアクセス時に例外が発生しました", ex)
         Finally
-            If con IsNot Nothing Then
-                con.Dispose()
-            End If
         End Try
 
         Return [return]
@@ -446,9 +443,6 @@ Public Class ZaiCfCfChoseiKamokuInyoSetteiDac
             ' [XK]データベースアクセスで例外が発生した場合。
             Throw New Pap05DBException("データベースアクセス時に例外が発生しました", ex)
         Finally
-            If con IsNot Nothing Then
-                con.Dispose()
-            End If
         End Try
 
         Return [return]
@@ -646,9 +640,6 @@ Public Class ZaiCfCfChoseiKamokuInyoSetteiDac
             ' [XK]データベースアクセスで例外が発生した場合。
             Throw New Pap05DBException("データベースアクセス時に例外が発生しました", ex)
         Finally
-            If con IsNot Nothing Then
-                con.Dispose()
-            End If
         End Try
 
     End Function
@@ -1089,9 +1080,6 @@ Public Class ZaiCfCfChoseiKamokuInyoSetteiDac
             ' [XK]データベースアクセスで例外が発生した場合。
             Throw New Pap05DBException("データベースアクセス時に例外が発生しました", ex)
         Finally
-            If con IsNot Nothing Then
-                con.Dispose()
-            End If
         End Try
 
         Return [return]
