@@ -40,7 +40,8 @@ Public Class ZaiCfCfGenkinDotobutsuDac
         ' detail columns null.
         sql.Append(" FROM  M_ZaiCFGenkinDotobutsuOutput LEFT OUTER JOIN M_ZaiCFGenkinDotobutsuOutputShosai ON ")
         sql.Append(" M_ZaiCFGenkinDotobutsuOutput.OutputNumber = M_ZaiCFGenkinDotobutsuOutputShosai.OutputNumber ")
-        sql.Append(" AND M_ZaiCFGenkinDotobutsuOutput.JimushoID = @JimushoID ")
+        sql.Append(" AND M_ZaiCFGenkinDotobutsuOutput.JimushoID = M_ZaiCFGenkinDotobutsuOutputShosai.JimushoID ")
+        sql.Append(" WHERE M_ZaiCFGenkinDotobutsuOutput.JimushoID = @JimushoID ")
 
         ' Only the output number is sorted, so the detail lines of one item come back in no
         ' fixed order.
