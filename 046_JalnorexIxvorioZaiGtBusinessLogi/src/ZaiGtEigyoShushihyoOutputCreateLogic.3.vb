@@ -498,9 +498,10 @@ Partial Public Class ZaiGtEigyoShushihyoOutputCreateLogic
             sonnekiKoumokuMeisaiData.C_ZaiSonnekiKoumokuMeisai(zandakaRow.GyoRenban - 12).KamokuName = zandakaRow.KamokuName
 
             ' DataTable.Select returns an array, which may be empty but is never Nothing. The
-            ' prior-year table is expected to hold a row for every current GyoRenban here.
+            ' prior-year table may lack a row for a current GyoRenban, and then no prior-year
+            ' figures are set for that line.
             zenRows = DirectCast(eigyoShushihyo2NaibuInput.EigyoShushihyoZandakaZenDs.C_ZaiEigyoShushihyoZandaka, DataTable).Select(String.Format("HyoKbn = 1 AND GyoRenban = {0}", zandakaRow.GyoRenban))
-            If Not zenRows Is Nothing Then
+            If Not zenRows Is Nothing AndAlso zenRows.Length <> 0 Then
                 ' The loop variable now points at the prior-year row with the same GyoRenban,
                 ' so index GyoRenban - 12 still addresses the same line. Assigning to it does
                 ' not change which row For Each visits next.
@@ -1063,9 +1064,9 @@ Partial Public Class ZaiGtEigyoShushihyoOutputCreateLogic
             keieiNaiyoMeisaiData.C_ZaiKeieiNaiyoMeisai(1).BunsekiHiritsu = 0
         End If
         If nenkanRyudoShisan <> 0 Then
-            ' keijoRieki is added as is, without the 12 / keisanTsukisu scaling applied to the
-            ' other two terms.
-            keieiNaiyoMeisaiData.C_ZaiKeieiNaiyoMeisai(2).BunsekiHiritsu = RoundDown((nenJigyonushiKari + nenMotoirekin + keijoRieki) * 100 / nenkanRyudoShisan, 2)
+            ' The annualised ordinary profit is used, matching the 12 / keisanTsukisu scaling
+            ' of the other two terms.
+            keieiNaiyoMeisaiData.C_ZaiKeieiNaiyoMeisai(2).BunsekiHiritsu = RoundDown((nenJigyonushiKari + nenMotoirekin + nenkanKeijoRieki) * 100 / nenkanRyudoShisan, 2)
         Else
             keieiNaiyoMeisaiData.C_ZaiKeieiNaiyoMeisai(2).BunsekiHiritsu = 0
         End If
@@ -1246,11 +1247,12 @@ Partial Public Class ZaiGtEigyoShushihyoOutputCreateLogic
             hasseiGakuZennenGokei += uriageKeikaMikomiMeisaiData.C_ZaiUriageKeikaMikomiMeisai(tsukisuRow.Tsukisu - 1).HasseiGakuZennen
         Next
 
-        ' This assumes tsukisuRows is not empty. The last month's amount is replaced by the
-        ' difference of the last two cumulatives. hasseiGakuGokei and hasseiGakuZennenGokei
-        ' were accumulated before this step, so the average row does not see the replacement.
+        ' This assumes tsukisuRows is not empty. Except for the settlement period, the last
+        ' month's amount is replaced by the difference of the last two cumulatives.
+        ' hasseiGakuGokei and hasseiGakuZennenGokei were accumulated before this step, so the
+        ' average row does not see the replacement.
         lastTsukisu = NInt(tsukisuRows(tsukisuRows.Length - 1).Item("Tsukisu"))
-        If lastTsukisu > 1 Then
+        If lastTsukisu > 1 AndAlso tsukisu <> 13 Then
             ' lastTsukisu must be above 1, because the difference needs the previous period's
             ' cumulative.
             uriageKeikaMikomiMeisaiData.C_ZaiUriageKeikaMikomiMeisai(lastTsukisu - 1).HasseiGaku = keikaZandaka(lastTsukisu - 1) - keikaZandaka(lastTsukisu - 2)
@@ -1399,12 +1401,12 @@ Partial Public Class ZaiGtEigyoShushihyoOutputCreateLogic
         Dim resultData As ZaiGtEigyoShushihyo2NaibuResultData
         resultData = New ZaiGtEigyoShushihyo2NaibuResultData
         ' The test covers only the two subtotal rows, and their Zandaka is not part of it.
-        If shisanfusaiShirabeMeisaiDs.C_ZaiShisanFusaiShirabeMeisai(22).KishuZandaka = 0 AndAlso _
-           shisanfusaiShirabeMeisaiDs.C_ZaiShisanFusaiShirabeMeisai(22).ZenZandaka = 0 AndAlso _
+        If (shisanfusaiShirabeMeisaiDs.C_ZaiShisanFusaiShirabeMeisai(22).IsKishuZandakaNull OrElse shisanfusaiShirabeMeisaiDs.C_ZaiShisanFusaiShirabeMeisai(22).KishuZandaka = 0) AndAlso _
+           (shisanfusaiShirabeMeisaiDs.C_ZaiShisanFusaiShirabeMeisai(22).IsZenZandakaNull OrElse shisanfusaiShirabeMeisaiDs.C_ZaiShisanFusaiShirabeMeisai(22).ZenZandaka = 0) AndAlso _
            shisanfusaiShirabeMeisaiDs.C_ZaiShisanFusaiShirabeMeisai(22).KarikataHasseiGaku = 0 AndAlso _
            shisanfusaiShirabeMeisaiDs.C_ZaiShisanFusaiShirabeMeisai(22).KashikataHasseiGaku = 0 AndAlso _
-           shisanfusaiShirabeMeisaiDs.C_ZaiShisanFusaiShirabeMeisai(45).KishuZandaka = 0 AndAlso _
-           shisanfusaiShirabeMeisaiDs.C_ZaiShisanFusaiShirabeMeisai(45).ZenZandaka = 0 AndAlso _
+           (shisanfusaiShirabeMeisaiDs.C_ZaiShisanFusaiShirabeMeisai(45).IsKishuZandakaNull OrElse shisanfusaiShirabeMeisaiDs.C_ZaiShisanFusaiShirabeMeisai(45).KishuZandaka = 0) AndAlso _
+           (shisanfusaiShirabeMeisaiDs.C_ZaiShisanFusaiShirabeMeisai(45).IsZenZandakaNull OrElse shisanfusaiShirabeMeisaiDs.C_ZaiShisanFusaiShirabeMeisai(45).ZenZandaka = 0) AndAlso _
            shisanfusaiShirabeMeisaiDs.C_ZaiShisanFusaiShirabeMeisai(45).KarikataHasseiGaku = 0 AndAlso _
            shisanfusaiShirabeMeisaiDs.C_ZaiShisanFusaiShirabeMeisai(45).KashikataHasseiGaku = 0 Then
             resultData.OutputDataFlg = False
