@@ -227,7 +227,7 @@ Partial Public Class ZaiGtHakushiShisanhyoOutputCreateLogic
                     chohyoOrderExRowNN = Nothing
                     '帳票出力順序を取得（表区分＝試算区分、行連番順
                     chohyoOrderExRow = chohyoOrderExData.V_ZaiChohyoOrderEx.Select(String.Format("HyoKbn = {0}", hyoKbn), _
-                                                                                   "GyoKbn ASC, GyoRenban ASC")
+                                                                                   "GyoRenban ASC, GyoKbn ASC")
 
                     '帳票出力順序の数だけループ
                     For kamokuCount As Integer = 0 To chohyoOrderExRow.Length - 1
@@ -291,10 +291,10 @@ Partial Public Class ZaiGtHakushiShisanhyoOutputCreateLogic
 
                             For loop_i As Integer = 0 To chohyoOrderExRowNN.Length - 1
                                 ' Picks the order row whose account sorts first by
-                                ' KamokuCodeChar. kamokuZanDataRow(0) needs at least one
-                                ' matching balance row. If no order row matches,
+                                ' KamokuCodeChar. With no matching balance row, the first
+                                ' order row is taken. If no order row matches,
                                 ' chohyoOrderExRowC stays Nothing.
-                                If chohyoOrderExRowNN(loop_i).InyoKamokuNaibuID = kamokuZanDataRow(0).KamokuNaibuID Then
+                                If kamokuZanDataRow.Length = 0 OrElse chohyoOrderExRowNN(loop_i).InyoKamokuNaibuID = kamokuZanDataRow(0).KamokuNaibuID Then
                                     chohyoOrderExRowC = chohyoOrderExRowNN(loop_i)
                                     Exit For
                                 End If
@@ -797,9 +797,9 @@ Partial Public Class ZaiGtHakushiShisanhyoOutputCreateLogic
                             OrElse (kanjoKamokuSisanShokuchiKanjo IsNot Nothing AndAlso 0 < kanjoKamokuSisanShokuchiKanjo.Length) Then
                             ' Any non-zero Zandaka on the first matched composite account,
                             ' summed from targetTsukisu to TsukisuTo, sets the error.
-                            If 0 < kanjoKamokuSisanFukugoKanjo.Length AndAlso 0 <> GetKingakuFromKamoku(targetTsukisu, shisanhyoInputData.TsukisuTo, "Zandaka", kanjoKamokuSisanFukugoKanjo(0)) Then
+                            If kanjoKamokuSisanFukugoKanjo IsNot Nothing AndAlso 0 < kanjoKamokuSisanFukugoKanjo.Length AndAlso 0 <> GetKingakuFromKamoku(targetTsukisu, shisanhyoInputData.TsukisuTo, "Zandaka", kanjoKamokuSisanFukugoKanjo(0)) Then
                                 totalFukugoErrorKbn = 1
-                            ElseIf kanjoKamokuSisanShokuchiKanjo IsNot Nothing AndAlso 0 <> GetKingakuFromKamoku(targetTsukisu, shisanhyoInputData.TsukisuTo, "Zandaka", kanjoKamokuSisanShokuchiKanjo(0)) Then
+                            ElseIf kanjoKamokuSisanShokuchiKanjo IsNot Nothing AndAlso 0 < kanjoKamokuSisanShokuchiKanjo.Length AndAlso 0 <> GetKingakuFromKamoku(targetTsukisu, shisanhyoInputData.TsukisuTo, "Zandaka", kanjoKamokuSisanShokuchiKanjo(0)) Then
                                 totalFukugoErrorKbn = 1
                             Else
                                 totalFukugoErrorKbn = 0
