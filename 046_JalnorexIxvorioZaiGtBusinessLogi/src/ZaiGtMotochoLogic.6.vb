@@ -316,7 +316,7 @@ Partial Public Class ZaiGtMotochoLogic
                     outputFlg = kamokuRowData.HojoShiyoKbn
                 Else
                     kamokuCode = 0
-                    kamokuHyojiName.PadLeft(16)
+                    kamokuHyojiName = kamokuHyojiName.PadLeft(16)
                 End If
                 kamokuRow = Nothing
             End If
@@ -339,8 +339,8 @@ Partial Public Class ZaiGtMotochoLogic
                         hojoCode = hojoKamokuRowData.HojoCode
                         hojoHyojiName = hojoKamokuRowData.HojoName
                     Else
-                        hojoCode.PadLeft(3)
-                        hojoHyojiName.PadLeft(16)
+                        hojoCode = hojoCode.PadLeft(3)
+                        hojoHyojiName = hojoHyojiName.PadLeft(16)
                     End If
                     hojoKamokuRow = Nothing
                 End If
