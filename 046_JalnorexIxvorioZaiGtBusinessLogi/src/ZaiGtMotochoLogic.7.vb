@@ -80,7 +80,7 @@ Partial Public Class ZaiGtMotochoLogic
             cZaiMotochoResultRow.DenpyoNumber = cZaiTannitsu.DenpyoNumber
             cZaiMotochoResultRow.NDenpyoDate = cZaiTannitsu.NDenpyoDate
             cZaiMotochoResultRow.Tekiyo = cZaiTannitsu.Tekiyo
-            cZaiMotochoResultRow.NKakuninMarkNaibuID = cZaiTannitsu.KakuninMarkNaibuID
+            cZaiMotochoResultRow.NKakuninMarkNaibuID = cZaiTannitsu.NKakuninMarkNaibuID
             cZaiMotochoResultRow.IsMenzei = IsMenzei
 
             '相手科目ＩＤが外部科目が掛で、本支店間勘定の税額指定
