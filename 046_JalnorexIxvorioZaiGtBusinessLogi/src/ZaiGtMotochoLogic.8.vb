@@ -231,7 +231,7 @@ Partial Public Class ZaiGtMotochoLogic
                        userContext.JimushoID, 1, .AiteInputKbn)
 
             '税率区分コードから名称を取得（画面と同じ桁数にする）
-            Dim aiteZeiritu As ZaiFwZeiritsuListData = GetZeiritsu(userContext, zaiZeiritsu, basicDs, .DenpyoDate, .AiteZeiritsuKbn)
+            Dim aiteZeiritu As ZaiFwZeiritsuListData = If(.IsDenpyoDateNull, Nothing, GetZeiritsu(userContext, zaiZeiritsu, basicDs, .DenpyoDate, .AiteZeiritsuKbn))
 
             ' A missing input-category entry gives an empty name, as on the own side.
             .AiteInputKbnName = If(aiteInputKbnNameRow IsNot Nothing, aiteInputKbnNameRow.KbnNameItemName2, String.Empty) ' 入力区分名称
@@ -239,7 +239,7 @@ Partial Public Class ZaiGtMotochoLogic
             .AiteZeiritsuKbnName = If(Not aiteZeiritu Is Nothing, aiteZeiritu.ZeiritsuName, String.Empty) ' 税率区分名称
             ' The counterpart only gets the journal-style tax name. Its display-style name is
             ' not set here.
-            Dim aiteKazeiKbnName2Row As ZaiKazeiKbnData.M_ZaiKazeiKbnRow = SelectDataRowByKazeiKubun(zaiKazeiKbn.M_ZaiKazeiKbn, .AiteKazeiKbn)
+            Dim aiteKazeiKbnName2Row As ZaiKazeiKbnData.M_ZaiKazeiKbnRow = If(zaiKazeiKbn Is Nothing, Nothing, SelectDataRowByKazeiKubun(zaiKazeiKbn.M_ZaiKazeiKbn, .AiteKazeiKbn))
             .AiteKazeiKbnName2 = If(Not aiteKazeiKbnName2Row Is Nothing, aiteKazeiKbnName2Row.ShiwakeKazeiName, String.Empty)   '課税区分名称（仕訳課税名称）
 
             '仮払仮受基本情報の課税区分名称の取得を行う
@@ -274,7 +274,8 @@ Partial Public Class ZaiGtMotochoLogic
                         End If
                     Case 2, 4
                         '補助科目の場合
-                        If jiSettlementKazeKbnNo.Equals(99) Then
+                        Dim mkF As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow = SelectDataRowByKamokuNaibuID(kanjokamoku.M_ZaiKanjoKamoku, choBoKamoku)
+                        If mkF IsNot Nothing AndAlso mkF.KazeiKbn.Equals(99) Then
                             Dim mhF As ZaiHojoKamokuData.M_ZaiHojoKamokuRow
                             mhF = SelectDataRowByHojoKamokuNaibuID(hojoKamoku.M_ZaiHojoKamoku, choBoKamoku, choBoHojoKamoku)
                             If Not mhF Is Nothing Then
@@ -299,7 +300,7 @@ Partial Public Class ZaiGtMotochoLogic
                 jiSettlementKazeKbnName = Nothing
                 ' The name comes from HyojiName2, the same column used for the row's own
                 ' category name, so the two can be compared.
-                Dim zaiKazeiKbnRow As ZaiKazeiKbnData.M_ZaiKazeiKbnRow = SelectDataRowByKazeiKubun(zaiKazeiKbn.M_ZaiKazeiKbn, jiSettlementKazeKbnNo)
+                Dim zaiKazeiKbnRow As ZaiKazeiKbnData.M_ZaiKazeiKbnRow = If(zaiKazeiKbn Is Nothing, Nothing, SelectDataRowByKazeiKubun(zaiKazeiKbn.M_ZaiKazeiKbn, jiSettlementKazeKbnNo))
                 If Not zaiKazeiKbnRow Is Nothing Then
                     jiSettlementKazeKbnName = zaiKazeiKbnRow.HyojiName2 '課税区分名称
                 End If
