@@ -308,7 +308,7 @@ Partial Public Class ZaiGtMotochoLogic
                         If 0 <> rows2.Length Then
                             If Not 0 = karibaraiShohizeiKariKingaku Then
                                 If rows2(0).IsMotoKariKingakuNull Then
-                                    rows2(0).MotoKariKingaku = karibaraiShohizeiKariKingaku * -1
+                                    rows2(0).MotoKariKingaku = karibaraiShohizeiKariKingaku
                                 Else
                                     rows2(0).MotoKariKingaku += karibaraiShohizeiKariKingaku
                                 End If
@@ -822,8 +822,10 @@ Partial Public Class ZaiGtMotochoLogic
                         If (0 < tougetsuZandakaKingaku AndAlso tougetsuKubun.Equals("0")) OrElse _
                             (tougetsuZandakaKingaku < 0 AndAlso tougetsuKubun.Equals("1")) Then
                             tougetsuzandaka.C_ZaiMotochoResult(0).MotoKariKingaku = System.Math.Abs(tougetsuZandakaKingaku)
+                            tougetsuzandaka.C_ZaiMotochoResult(0).SetMotoKashiKingakuNull()
                         Else
                             tougetsuzandaka.C_ZaiMotochoResult(0).MotoKashiKingaku = System.Math.Abs(tougetsuZandakaKingaku)
+                            tougetsuzandaka.C_ZaiMotochoResult(0).SetMotoKariKingakuNull()
                         End If
                         tougetsuzandaka.C_ZaiMotochoResult(0).Zandaka = tougetsuZandakaKingaku
                         If Decimal.Zero <> tougetsuZandakaKingaku Then
