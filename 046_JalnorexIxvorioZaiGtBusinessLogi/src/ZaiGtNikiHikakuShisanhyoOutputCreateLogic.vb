@@ -581,7 +581,7 @@ Public Class ZaiGtNikiHikakuShisanhyoOutputCreateLogic
                                 '科目名を勘定科目残高情報の科目表示名にセットする。
                                 nikiHikakuShisanMeisaiRow.KamokuName = kamokuZandakaDataRow(0).KamokuHyojiName
                                 '勘定科目残高情報設定処理（MakeZandakaMeisaiData)を行う。
-                                nikiHikakuShisanMeisaiRow = Me.MakeZandakaMeisaiData(tsukisu, zenkiranKingaku, chohyoOrderExData.V_ZaiChohyoOrderEx(J), kamokuZandakaDataRow(0), kamokuZandakaDataZenRow(0), nikiHikakuShisanMeisaiRow)
+                                nikiHikakuShisanMeisaiRow = Me.MakeZandakaMeisaiData(tsukisu, zenkiranKingaku, chohyoOrderExData.V_ZaiChohyoOrderEx(J), kamokuZandakaDataRow(0), If(kamokuZandakaDataZenRow Is Nothing OrElse kamokuZandakaDataZenRow.Length = 0, Nothing, kamokuZandakaDataZenRow(0)), nikiHikakuShisanMeisaiRow)
                             End If
                         ElseIf chohyoOrderExData.V_ZaiChohyoOrderEx(J).GyoKbn.Equals("2") Then
                             If Not gokeiKamokuZandakaDataRow Is Nothing AndAlso 0 <> gokeiKamokuZandakaDataRow.Length Then
@@ -1020,7 +1020,12 @@ Public Class ZaiGtNikiHikakuShisanhyoOutputCreateLogic
             balanceCheckRow.BalanceErrorKbn = 0
         End If
 
-        balanceCheckRow.Tsuki = tsukisuData.C_ZaiTsukisu(0).Tsuki
+        Dim tsukiRows() As CZaiTsukisuData.C_ZaiTsukisuRow = tsukisuData.C_ZaiTsukisu.Select("Tsukisu = " & syoiGetsu)
+        If 0 < tsukiRows.Length Then
+            balanceCheckRow.Tsuki = tsukiRows(0).Tsuki
+        Else
+            balanceCheckRow.Tsuki = tsukisuData.C_ZaiTsukisu(0).Tsuki
+        End If
         Return balanceCheckRow
 
     End Function
@@ -1189,10 +1194,10 @@ Public Class ZaiGtNikiHikakuShisanhyoOutputCreateLogic
                 kamokuZandakaDataZenRow = kamokuZandakaZenData.C_ZaiKamokuZandaka.Select("KamokuNaibuID = " & chohyoOrderExRow(0).InyoKamokuNaibuID & " And HojoNaibuID Is Null ")
 
                 If (Not kamokuZandakaDataRow Is Nothing AndAlso 0 < kamokuZandakaDataRow.Length) Then
-                    kamokuZandakaDataRow(0) = Me.SetShisanhyoGensonSonshitu(kamokuZandakaDataRow(0), 1)
+                    kamokuZandakaDataRow(0) = Me.SetShisanhyoGensonSonshitu(Me.CopyKamokuZandakaRow(kamokuZandakaDataRow(0)), 1)
                 End If
                 If (Not kamokuZandakaDataZenRow Is Nothing AndAlso 0 < kamokuZandakaDataZenRow.Length) Then
-                    kamokuZandakaDataZenRow(0) = Me.SetShisanhyoGensonSonshitu(kamokuZandakaDataZenRow(0), 2)
+                    kamokuZandakaDataZenRow(0) = Me.SetShisanhyoGensonSonshitu(Me.CopyKamokuZandakaRow(kamokuZandakaDataZenRow(0)), 2)
                 End If
             ElseIf chohyoOrderExRow(0).GyoKbn.Equals("2") Then
                 '行区分="2"（合計科目）の場合
@@ -1225,10 +1230,10 @@ Public Class ZaiGtNikiHikakuShisanhyoOutputCreateLogic
             For x As Integer = 0 To kamokuZandakaDataRow.Length - 1
                 ' The impairment addition is applied to each source row before the rows are
                 ' merged.
-                kamokuZandakaDataRow(x) = Me.SetShisanhyoGensonSonshitu(kamokuZandakaDataRow(x), 1)
+                kamokuZandakaDataRow(x) = Me.SetShisanhyoGensonSonshitu(Me.CopyKamokuZandakaRow(kamokuZandakaDataRow(x)), 1)
             Next
             For x As Integer = 0 To kamokuZandakaDataZenRow.Length - 1
-                kamokuZandakaDataZenRow(x) = Me.SetShisanhyoGensonSonshitu(kamokuZandakaDataZenRow(x), 2)
+                kamokuZandakaDataZenRow(x) = Me.SetShisanhyoGensonSonshitu(Me.CopyKamokuZandakaRow(kamokuZandakaDataZenRow(x)), 2)
             Next
 
             If 0 < kamokuZandakaDataRow.Length Then
@@ -1404,7 +1409,7 @@ Public Class ZaiGtNikiHikakuShisanhyoOutputCreateLogic
                     String.Compare(wkKamokuZandakaData.C_ZaiKamokuZandaka(H).KamokuCodeChar, kamokuCodeHyoki) < 0 Then
                     ' The row with the smallest KamokuCodeChar under culture-sensitive
                     ' String.Compare becomes the representative.
-                    kamokuCodeHyoki = kamokuZandakaRow(H).KamokuCodeChar
+                    kamokuCodeHyoki = wkKamokuZandakaData.C_ZaiKamokuZandaka(H).KamokuCodeChar
                     dataKensuu = H
                 End If
             Next
@@ -1501,6 +1506,12 @@ Public Class ZaiGtNikiHikakuShisanhyoOutputCreateLogic
 
         End If
         Return rtnZandakaRow
+    End Function
+
+    Private Function CopyKamokuZandakaRow(ByVal sourceRow As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow) As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
+        Dim copyData As New CZaiKamokuZandakaData
+        copyData.C_ZaiKamokuZandaka.ImportRow(sourceRow)
+        Return copyData.C_ZaiKamokuZandaka(0)
     End Function
 
     Private Function GetSeifuKingaku(ByVal kamokuNaibuID As Integer, ByVal kingaku As Decimal) As Decimal
@@ -2132,7 +2143,7 @@ Public Class ZaiGtNikiHikakuShisanhyoOutputCreateLogic
                 '最も小さい科目コードの行を代表とする
                 If kamokuCodeHyoki.Equals(String.Empty) OrElse _
                         String.Compare(wkKamokuZandakaData.C_ZaiKamokuZandaka(H).KamokuCodeChar, kamokuCodeHyoki) < 0 Then
-                    kamokuCodeHyoki = kamokuZandakaRow(H).KamokuCodeChar
+                    kamokuCodeHyoki = wkKamokuZandakaData.C_ZaiKamokuZandaka(H).KamokuCodeChar
                     dataKensuu = H
                 End If
 
