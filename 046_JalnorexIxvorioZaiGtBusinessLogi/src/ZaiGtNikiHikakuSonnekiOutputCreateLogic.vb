@@ -335,6 +335,7 @@ Public Class ZaiGtNikiHikakuSonnekiOutputCreateLogic
             End If
             rowForSeifu = Nothing
 
+            kessanKbn = String.Empty
             ' 決算仕訳つきでない場合
             If kessanShiwakeKbn = KessanNashi Then
                 ' Otherwise the field stays empty, which selects the columns that include
@@ -349,6 +350,7 @@ Public Class ZaiGtNikiHikakuSonnekiOutputCreateLogic
             For rowIndex As Integer = 0 To rowCount - 1
                 ' 月数
                 Dim tsukisu As Integer = tsukisuFrom + rowIndex
+                ruikeiTsukisu = KessanTsuki
                 If outputStyleData.M_ZaiOutputStyle(0).NikiHikakuSonnekiZenkiOutput.Equals(ZenkiOutputDogetsu) Then
                     ' Same-month mode moves the prior-year cumulative end to the current
                     ' month. Otherwise it stays at KessanTsuki (13), so the prior cumulative
