@@ -816,29 +816,29 @@ Public Class ZaiGtRengetsuSonnekiOutputCreateLogic
             ' KessanShiwake 0 selects the KessanNashi columns. The same choice is made for
             ' every amount below and in SelectKamokuZandaka, so the two must stay consistent.
             If rengetsuSonnekiInputData.KessanShiwake = 0 Then
-                If uriageZandakaRows1 IsNot Nothing AndAlso uriageZandakaRows1(0)("Zandaka" & tokiTsukisu & "KessanNashi") IsNot DBNull.Value Then
+                If uriageZandakaRows1 IsNot Nothing AndAlso uriageZandakaRows1.Length > 0 AndAlso uriageZandakaRows1(0)("Zandaka" & tokiTsukisu & "KessanNashi") IsNot DBNull.Value Then
                     uriageZandaka = DirectCast(uriageZandakaRows1(0)("Zandaka" & tokiTsukisu & "KessanNashi"), Decimal)
                 End If
-                If uriageZandakaRows2 IsNot Nothing AndAlso uriageZandakaRows2(0)("Zandaka" & tokiTsukisu & "KessanNashi") IsNot DBNull.Value Then
+                If uriageZandakaRows2 IsNot Nothing AndAlso uriageZandakaRows2.Length > 0 AndAlso uriageZandakaRows2(0)("Zandaka" & tokiTsukisu & "KessanNashi") IsNot DBNull.Value Then
                     zenkiUriageZandaka = DirectCast(uriageZandakaRows2(0)("Zandaka" & tokiTsukisu & "KessanNashi"), Decimal)
                 End If
-                If seizoGenkaZandakaRows1 IsNot Nothing AndAlso seizoGenkaZandakaRows1(0)("Zandaka" & tokiTsukisu & "KessanNashi") IsNot DBNull.Value Then
+                If seizoGenkaZandakaRows1 IsNot Nothing AndAlso seizoGenkaZandakaRows1.Length > 0 AndAlso seizoGenkaZandakaRows1(0)("Zandaka" & tokiTsukisu & "KessanNashi") IsNot DBNull.Value Then
                     seizoGenkaZandaka = DirectCast(seizoGenkaZandakaRows1(0)("Zandaka" & tokiTsukisu & "KessanNashi"), Decimal)
                 End If
-                If seizoGenkaZandakaRows2 IsNot Nothing AndAlso seizoGenkaZandakaRows2(0)("Zandaka" & tokiTsukisu & "KessanNashi") IsNot DBNull.Value Then
+                If seizoGenkaZandakaRows2 IsNot Nothing AndAlso seizoGenkaZandakaRows2.Length > 0 AndAlso seizoGenkaZandakaRows2(0)("Zandaka" & tokiTsukisu & "KessanNashi") IsNot DBNull.Value Then
                     zenkiSeizoGenkaZandaka = DirectCast(seizoGenkaZandakaRows2(0)("Zandaka" & tokiTsukisu & "KessanNashi"), Decimal)
                 End If
             Else
-                If uriageZandakaRows1 IsNot Nothing AndAlso uriageZandakaRows1(0)("Zandaka" & tokiTsukisu) IsNot DBNull.Value Then
+                If uriageZandakaRows1 IsNot Nothing AndAlso uriageZandakaRows1.Length > 0 AndAlso uriageZandakaRows1(0)("Zandaka" & tokiTsukisu) IsNot DBNull.Value Then
                     uriageZandaka = DirectCast(uriageZandakaRows1(0)("Zandaka" & tokiTsukisu), Decimal)
                 End If
-                If uriageZandakaRows2 IsNot Nothing AndAlso uriageZandakaRows2(0)("Zandaka" & tokiTsukisu) IsNot DBNull.Value Then
+                If uriageZandakaRows2 IsNot Nothing AndAlso uriageZandakaRows2.Length > 0 AndAlso uriageZandakaRows2(0)("Zandaka" & tokiTsukisu) IsNot DBNull.Value Then
                     zenkiUriageZandaka = DirectCast(uriageZandakaRows2(0)("Zandaka" & tokiTsukisu), Decimal)
                 End If
-                If seizoGenkaZandakaRows1 IsNot Nothing AndAlso seizoGenkaZandakaRows1(0)("Zandaka" & tokiTsukisu) IsNot DBNull.Value Then
+                If seizoGenkaZandakaRows1 IsNot Nothing AndAlso seizoGenkaZandakaRows1.Length > 0 AndAlso seizoGenkaZandakaRows1(0)("Zandaka" & tokiTsukisu) IsNot DBNull.Value Then
                     seizoGenkaZandaka = DirectCast(seizoGenkaZandakaRows1(0)("Zandaka" & tokiTsukisu), Decimal)
                 End If
-                If seizoGenkaZandakaRows2 IsNot Nothing AndAlso seizoGenkaZandakaRows2(0)("Zandaka" & tokiTsukisu) IsNot DBNull.Value Then
+                If seizoGenkaZandakaRows2 IsNot Nothing AndAlso seizoGenkaZandakaRows2.Length > 0 AndAlso seizoGenkaZandakaRows2(0)("Zandaka" & tokiTsukisu) IsNot DBNull.Value Then
                     zenkiSeizoGenkaZandaka = DirectCast(seizoGenkaZandakaRows2(0)("Zandaka" & tokiTsukisu), Decimal)
                 End If
             End If
