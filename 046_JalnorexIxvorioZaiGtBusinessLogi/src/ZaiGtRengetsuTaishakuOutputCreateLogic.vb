@@ -168,7 +168,9 @@ Public Class ZaiGtRengetsuTaishakuOutputCreateLogic
                             nextKasenKbn = rengetsuTaishakuOutputMeisaiDs(headerIndex). _
                             C_ZaiRengetsuTaishakuOutputMeisai(index).KasenKbn
                             '仮設区分に一個下の行の値を設定
-                            If nextKasenKbn < rengetsuTaishakuOutputMeisaiDs(headerIndex). _
+                            If rengetsuTaishakuOutputMeisaiDs(headerIndex). _
+                                C_ZaiRengetsuTaishakuOutputMeisai(index + 1).IsKasenKbnNull = False AndAlso _
+                                nextKasenKbn < rengetsuTaishakuOutputMeisaiDs(headerIndex). _
                                 C_ZaiRengetsuTaishakuOutputMeisai(index + 1).KasenKbn Then
                                 rengetsuTaishakuOutputMeisaiDs(headerIndex). _
                                 C_ZaiRengetsuTaishakuOutputMeisai(index).KasenKbn = _
@@ -936,16 +938,16 @@ Public Class ZaiGtRengetsuTaishakuOutputCreateLogic
                             If kessanShiwake.Equals("1") Then
 
                                 If rows(j).SeifuKbn.Equals("P") Then
-                                    resultRow.TokiHassei += kingaku - zandakaDatas(0).KishuZandaka * seifuFactor
+                                    resultRow.TokiHassei = kingaku - resultRow.KishuZandaka
                                 ElseIf rows(j).SeifuKbn.Equals("M") Then
-                                    resultRow.TokiHassei += kingaku - zandakaDatas(0).KishuZandaka * -1 * seifuFactor
+                                    resultRow.TokiHassei = kingaku - resultRow.KishuZandaka
                                 End If
 
                             ElseIf kessanShiwake.Equals("0") Then
                                 If rows(j).SeifuKbn.Equals("P") Then
-                                    resultRow.TokiHassei += kingaku - zandakaDatas(0).KishuZandaka * seifuFactor
+                                    resultRow.TokiHassei = kingaku - resultRow.KishuZandaka
                                 ElseIf rows(j).SeifuKbn.Equals("M") Then
-                                    resultRow.TokiHassei += kingaku - zandakaDatas(0).KishuZandaka * -1 * seifuFactor
+                                    resultRow.TokiHassei = kingaku - resultRow.KishuZandaka
                                 End If
                             End If
                         End If
