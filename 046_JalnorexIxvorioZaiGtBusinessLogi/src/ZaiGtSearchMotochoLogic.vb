@@ -478,6 +478,9 @@ Public Class ZaiGtSearchMotochoLogic
 				For Each invoiceTokureiRow As Fw.Data.ZaiInvoiceTokureiInfoData.M_ZaiInvoiceTokureiInfoRow In invoiceTokureiInfoDs.M_ZaiInvoiceTokureiInfo
 					invoiceTokureiList.Add(String.Format("'{0}'", EscapeSqlString(invoiceTokureiRow.TokureiName)))
 				Next
+				If invoiceTokureiList.Count = 0 Then
+					invoiceTokureiList.Add("''")
+				End If
 				andWhere = andWhere & String.Format("ISNULL(TokureiName,'')<>'' AND TokureiName NOT IN({0})) AND ", String.Join(",", invoiceTokureiList.ToArray))
 
 			ElseIf searchMotochoLogicData.TokureiName = Space(1) Then
