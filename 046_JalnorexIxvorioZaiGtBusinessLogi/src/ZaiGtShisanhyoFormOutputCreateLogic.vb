@@ -470,18 +470,26 @@ Public Class ZaiGtShisanhyoFormOutputCreateLogic
 
             Dim kingakuTokiJunsonekiKari As Decimal
             Dim kingakuTokiJunsonekiKashi As Decimal
-            ' Takes the profit total's movement for this month only. With an ID of -1 no row
-            ' matches.
+            ' Takes the profit total's movement for this month, or for the whole range in
+            ' cumulative mode. With an ID of -1 no row matches.
+            Dim tsukiToJunsoneki As Integer = shoriTsuki
+            If zaiShisanhyoInputData.OutputRuiseki = RuisekiKbnRuiseki Then
+                tsukiToJunsoneki = zaiShisanhyoInputData.TsukisuTo
+            End If
             gokeiKamokuZandakaDataRow = gokeiKamokuZandakaData.C_ZaiGokeiKamokuZandaka.Select(String.Format("GokeiNaibuID = {0}", naibuIDTokiJunsoneki))
             If 0 < gokeiKamokuZandakaDataRow.Length Then
-                If kessanFlg Then                       '決算（処理月の決算仕訳のみ）
-                    kingakuTokiJunsonekiKari = NullReplace.NDec(gokeiKamokuZandakaDataRow(0).Item(String.Format("KarikataHasseiGaku{0}", shoriTsuki)))
-                    kingakuTokiJunsonekiKashi = NullReplace.NDec(gokeiKamokuZandakaDataRow(0).Item(String.Format("KashikataHasseiGaku{0}", shoriTsuki)))
+                kingakuTokiJunsonekiKari = 0D
+                kingakuTokiJunsonekiKashi = 0D
+                For t As Integer = shoriTsuki To tsukiToJunsoneki
+                    If kessanFlg Then                       '決算（処理月の決算仕訳のみ）
+                        kingakuTokiJunsonekiKari = kingakuTokiJunsonekiKari + NullReplace.NDec(gokeiKamokuZandakaDataRow(0).Item(String.Format("KarikataHasseiGaku{0}", t)))
+                        kingakuTokiJunsonekiKashi = kingakuTokiJunsonekiKashi + NullReplace.NDec(gokeiKamokuZandakaDataRow(0).Item(String.Format("KashikataHasseiGaku{0}", t)))
 
-                Else                                    '通常（期末日までの仕訳）
-                    kingakuTokiJunsonekiKari = NullReplace.NDec(gokeiKamokuZandakaDataRow(0).Item(String.Format("KarikataHasseiGaku{0}KessanNashi", shoriTsuki)))
-                    kingakuTokiJunsonekiKashi = NullReplace.NDec(gokeiKamokuZandakaDataRow(0).Item(String.Format("KashikataHasseiGaku{0}KessanNashi", shoriTsuki)))
-                End If
+                    Else                                    '通常（期末日までの仕訳）
+                        kingakuTokiJunsonekiKari = kingakuTokiJunsonekiKari + NullReplace.NDec(gokeiKamokuZandakaDataRow(0).Item(String.Format("KarikataHasseiGaku{0}KessanNashi", t)))
+                        kingakuTokiJunsonekiKashi = kingakuTokiJunsonekiKashi + NullReplace.NDec(gokeiKamokuZandakaDataRow(0).Item(String.Format("KashikataHasseiGaku{0}KessanNashi", t)))
+                    End If
+                Next
             End If
 
             Dim kingakuTokiJunsonekiKariChouseikin As Decimal
@@ -552,7 +560,7 @@ Public Class ZaiGtShisanhyoFormOutputCreateLogic
 
                         If 0 < kamokuZandakaDataRowFukugokanjo.Length AndAlso GetKingakuFromKamoku(shoriTsuki, zaiShisanhyoInputData.TsukisuTo, "Zandaka", kamokuZandakaDataRowFukugokanjo(0)) <> 0 Then
                             failurekbnTaishaku = 1
-                        ElseIf kamokuZandakaDataRowShokuchiKanjo IsNot Nothing AndAlso GetKingakuFromKamoku(shoriTsuki, zaiShisanhyoInputData.TsukisuTo, "Zandaka", kamokuZandakaDataRowShokuchiKanjo(0)) <> 0 Then
+                        ElseIf kamokuZandakaDataRowShokuchiKanjo IsNot Nothing AndAlso 0 < kamokuZandakaDataRowShokuchiKanjo.Length AndAlso GetKingakuFromKamoku(shoriTsuki, zaiShisanhyoInputData.TsukisuTo, "Zandaka", kamokuZandakaDataRowShokuchiKanjo(0)) <> 0 Then
                             failurekbnTaishaku = 1
                         Else
                             failurekbnTaishaku = 0
@@ -1772,9 +1780,8 @@ Public Class ZaiGtShisanhyoFormOutputCreateLogic
                     ' the chosen account.
                     chohyoOrderExRowC = naibuRow1Array(0)
 
-                    kamokuCount = 2
-
                     If kamokuZandakaRow.Length > 1 Then
+                        kamokuCount = 2
                         kamokuZandakaData2 = New CZaiKamokuZandakaData
                         Dim i As Integer
                         For i = 0 To kamokuZandakaRow.Length - 1
@@ -1838,6 +1845,7 @@ Public Class ZaiGtShisanhyoFormOutputCreateLogic
 
                     'データ追加
                     '正負
+                    kamokuZandakaRow(i).KishuZandaka = kamokuZandakaRow(i).KishuZandaka * Seifu_Sum
                     temp.KishuZandaka = temp.KishuZandaka + kamokuZandakaRow(i).KishuZandaka
 
                     Dim j As Integer
@@ -1914,9 +1922,9 @@ Public Class ZaiGtShisanhyoFormOutputCreateLogic
     End Function
 
     ''' <summary>
-    ''' Builds a filter that joins each account ID with AND and closes the trailing AND with "1
-    ''' = 1", so one ID of 10 gives "KamokuNaibuID = 10 AND 1 = 1". With no accounts the filter
-    ''' is just "1 = 1" and every balance row matches.
+    ''' Builds a filter that joins each account ID with OR and closes the trailing OR with "1
+    ''' = 0", so one ID of 10 gives "KamokuNaibuID = 10 OR 1 = 0". With no accounts the filter
+    ''' is just "1 = 0" and no balance row matches.
     ''' </summary>
     Private Function GetKamokuZandakaDataRow(ByVal kanjokamokuData As ZaiKanjoKamokuData, ByVal kamokuZandakaData As CZaiKamokuZandakaData) As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow()
 
@@ -1931,10 +1939,10 @@ Public Class ZaiGtShisanhyoFormOutputCreateLogic
 
         For i = 0 To kanjoKamokuRow.Length - 1
             work2.Append("KamokuNaibuID = ")
-            work2.Append(kanjoKamokuRow(i).KamokuNaibuID & " AND ")
+            work2.Append(kanjoKamokuRow(i).KamokuNaibuID & " OR ")
         Next i
 
-        work2.Append("1 = 1")
+        work2.Append("1 = 0")
 
         kamokuZandakaDataRow = kamokuZandakaData.C_ZaiKamokuZandaka.Select(work2.ToString)
 
