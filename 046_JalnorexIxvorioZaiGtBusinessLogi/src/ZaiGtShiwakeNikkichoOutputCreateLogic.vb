@@ -344,18 +344,20 @@ Public Class ZaiGtShiwakeNikkichoOutputCreateLogic
                                             Zai.Fw.Data.CZaiTsukisuData.C_ZaiTsukisuRow())
 
 
-                        '20110921 年号変換
-                        Dim tsukiDateInfo As Framework.Library.JapaneseEra
-                        tsukiDateInfo = convertFormatL.ToJapaneseEra(_sortedTsukisuDr(0).KikanTo)
-                        cTsukiHeadDr.Nen = String.Format("{0}{1}年", tsukiDateInfo.Era, ChangeGannen(tsukiDateInfo.Year))
+                        If _sortedTsukisuDr.Length <> 0 Then
+                            '20110921 年号変換
+                            Dim tsukiDateInfo As Framework.Library.JapaneseEra
+                            tsukiDateInfo = convertFormatL.ToJapaneseEra(_sortedTsukisuDr(0).KikanTo)
+                            cTsukiHeadDr.Nen = String.Format("{0}{1}年", tsukiDateInfo.Era, ChangeGannen(tsukiDateInfo.Year))
 
-                        cTsukiHeadDr.Tsuki = tsukiDateInfo.Month
-                        ' Month count 13 is labelled as the closing month. Other counts are
-                        ' padded to two characters, so 4 prints as "（ 4ヶ月目）".
-                        If (_sortedTsukisuDr(0).Tsukisu = 13) Then
-                            cTsukiHeadDr.Tsukisu = "（ 決算月 ）"
-                        Else
-                            cTsukiHeadDr.Tsukisu = String.Format("（{0,2}ヶ月目）", _sortedTsukisuDr(0).Tsukisu)
+                            cTsukiHeadDr.Tsuki = tsukiDateInfo.Month
+                            ' Month count 13 is labelled as the closing month. Other counts are
+                            ' padded to two characters, so 4 prints as "（ 4ヶ月目）".
+                            If (_sortedTsukisuDr(0).Tsukisu = 13) Then
+                                cTsukiHeadDr.Tsukisu = "（ 決算月 ）"
+                            Else
+                                cTsukiHeadDr.Tsukisu = String.Format("（{0,2}ヶ月目）", _sortedTsukisuDr(0).Tsukisu)
+                            End If
                         End If
 
                     End If
