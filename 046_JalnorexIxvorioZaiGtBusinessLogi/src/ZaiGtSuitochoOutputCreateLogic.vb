@@ -737,7 +737,7 @@ Public Class ZaiGtSuitochoOutputCreateLogic
             meisaiRow.NKashiKingaku = row.NMotoKariKingaku
             '借方計:税込、かつ免税事業者ではない
 
-            If row.JiInputKbn = "2" AndAlso Not meisaiRow.IsMenzei Then
+            If row.JiInputKbn = "2" AndAlso Not row.IsMenzei Then
                 '借方金額がNULL値でない場合、消費税額は登録時の５項目の計算に従うため、元帳の消費税額に基づいて税額を入力する
                 If Not meisaiRow.IsKariKingakuNull Then
                     meisaiRow.NKariShohizeiKingaku = row.NMotoKashiShohizeiKingaku
@@ -756,7 +756,7 @@ Public Class ZaiGtSuitochoOutputCreateLogic
             meisaiRow.NKashiKingaku = row.NMotoKashiKingaku
             '借方計:税込、かつ免税事業者ではない
 
-            If row.JiInputKbn = "2" AndAlso Not meisaiRow.IsMenzei Then
+            If row.JiInputKbn = "2" AndAlso Not row.IsMenzei Then
                 '借方金額がNULL値でない場合、消費税額は登録時の５項目の計算に従うため、元帳の消費税額に基づいて税額を入力する
                 If Not meisaiRow.IsKariKingakuNull Then
                     meisaiRow.NKariShohizeiKingaku = row.NMotoKariShohizeiKingaku
