@@ -635,21 +635,23 @@ Public Class ZaiKaYosanKanriFormOutputCreateLogic
         If gokeiKamokuData IsNot Nothing Then
             For Each gokeiKamokuYosanRow In gokeiKamokuData.M_ZaiGokeiKamoku
                 availableTempGokeiKamokuYosanRow = GokeiKamokuYosan.Select("GokeiNaibuID = " + gokeiKamokuYosanRow.GokeiNaibuID.ToString)
+                Dim kingaku As Decimal = 0
                 If availableTempGokeiKamokuYosanRow.Length > 0 Then
-                    bunboKingaku += availableTempGokeiKamokuYosanRow(0).NenYosanGaku
+                    kingaku = availableTempGokeiKamokuYosanRow(0).NenYosanGaku
                 End If
+                seifu = "P"
                 rowseifu = VZaiChohyoOrderEx.Select("GyoKbn = '2' AND InyoKamokuNaibuID = " + gokeiKamokuYosanRow.GokeiNaibuID.ToString)
                 If rowseifu.Length > 0 Then
                     seifu = rowseifu(0).SeifuKbn
                 End If
 
-                ' The sign is applied to the whole running total, including amounts added for
-                ' earlier gokei rows, not just to the current addend. For example, 100 then 50
-                ' with "M" on the second gives (100 + 50) * -1 = -150. seifu also carries over
-                ' between iterations when no GyoKbn '2' order row matches; it starts at "P".
+                ' The sign is applied only to the current gokei row's amount. For example, 100
+                ' then 50 with "M" on the second gives 100 + (50 * -1) = 50. seifu is "P" for
+                ' a gokei row when no GyoKbn '2' order row matches.
                 If seifu = "M" Then
-                    bunboKingaku *= -1
+                    kingaku *= -1
                 End If
+                bunboKingaku += kingaku
             Next
         End If
         Return bunboKingaku
