@@ -452,8 +452,8 @@ Partial Public Class ZaiKaYosanKanriOutputCreateLogic
         Dim gokeiData As ZaiGokeiKamokuData = fwLogic.GetGokeiKamokuDataByYosoShikibetsuID(Me.UserContext, shikibetsuId)
 
 
-        ' This is set once before the loop and never reset. After a row yields "M", later rows
-        ' with no matching order line keep "M" and flip the total again.
+        ' This is reset to "P" for each total account row, so a row with no matching order
+        ' line counts as plus.
         Dim seifuKbn As String = "P"
         Dim returnBunboKingaku As Decimal = 0
 
@@ -462,12 +462,14 @@ Partial Public Class ZaiKaYosanKanriOutputCreateLogic
             ' Every total account row under the ID is summed in the order the rows are
             ' returned.
             For Each gokei As ZaiGokeiKamokuData.M_ZaiGokeiKamokuRow In gokeiData.M_ZaiGokeiKamoku
+                seifuKbn = "P"
+                Dim zandaka As Decimal = 0
                 '合計科目残高から檀科目金額を取得
                 Dim gokeiZanRows() As CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow = DirectCast(Me.GokeiKamokuZandaka.[Select]("GokeiNaibuID = " + gokei.GokeiNaibuID.ToString()), CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow())
                 If gokeiZanRows.Length > 0 Then
                     ' Only the first balance row for the total account is used. A total
                     ' account with no balance row adds nothing.
-                    returnBunboKingaku += GetZandakaFromGokeiZandaka(gokeiZanRows(0), tsukisu)
+                    zandaka = GetZandakaFromGokeiZandaka(gokeiZanRows(0), tsukisu)
                 End If
                 '符号を取得
                 Dim chohyoRows() As VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow = DirectCast(VZaiChohyoOrderEx.[Select]("GyoKbn = '2' AND InyoKamokuNaibuID = " + gokei.GokeiNaibuID.ToString()), VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow())
@@ -480,11 +482,11 @@ Partial Public Class ZaiKaYosanKanriOutputCreateLogic
 
                 'マイナスの場合マイナスにする
                 If seifuKbn = "M" Then
-                    ' The sign flip applies to the running total, not only to this row's
-                    ' amount. With amounts 100 then 30 and the second row marked "M", the
-                    ' result is (100 + 30) * -1 = -130, so the result depends on row order.
-                    returnBunboKingaku = returnBunboKingaku * -1
+                    ' The sign flip applies only to this row's amount. With amounts 100
+                    ' then 30 and the second row marked "M", the result is 100 - 30 = 70.
+                    zandaka = zandaka * -1
                 End If
+                returnBunboKingaku += zandaka
             Next
 
         End If
