@@ -132,13 +132,10 @@ Public Class frmZaiCfChoseiInput
             uclChoseiInputKbn.Enabled = False
             If uclChoseiInputKbn.GuideData.M_ZaiCFChoseiInputKbnName.Count <> 0 Then
                 ' The first category is selected, so there is no previous one. F2 is turned
-                ' off and F3 turned on.
+                ' off, and F3 is turned on only when a next category exists.
                 uclChoseiInputKbn.Value = uclChoseiInputKbn.GuideData.M_ZaiCFChoseiInputKbnName(0).ChoseiInputKbn
                 txtChoseiInputKbnName.Text = uclChoseiInputKbn.GetChoseiKbnName()
-                uclBaseFunction.F2Enabled = False
-                uclBaseFunction.F2KeyText = String.Empty
-                uclBaseFunction.F3Enabled = True
-                uclBaseFunction.F3KeyText = "次へ"
+                SetuclFunctionControl()
             Else
                 ' With no categories, SetSheet leaves the sheet with zero rows.
                 uclChoseiInputKbn.Value = String.Empty
@@ -189,7 +186,7 @@ Public Class frmZaiCfChoseiInput
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面終了処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
         Finally
-            choseiKamokuInfoData.Dispose()
+            If _choseiKamokuInfoData IsNot Nothing Then _choseiKamokuInfoData.Dispose()
         End Try
     End Sub
 #End Region
