@@ -1116,8 +1116,10 @@ Public Class frmZaiCfChoseiKamokuInput
 
             ' Saved rows are marked unchanged. Rows in the Deleted state are left alone,
             ' because AcceptChanges on a deleted row would take it out of the table.
+            ' Blank-code rows were not in the saved copy, so they keep their state.
             For Each M_ZaiCFChoseiKamokuDataRow As Zai.Fw.Data.ZaiCFChoseiKamokuData.M_ZaiCFChoseiKamokuRow In choseiKamoku.M_ZaiCFChoseiKamoku
-                If M_ZaiCFChoseiKamokuDataRow.RowState <> DataRowState.Deleted Then
+                If M_ZaiCFChoseiKamokuDataRow.RowState <> DataRowState.Deleted AndAlso _
+                    Not NullReplace.NStr(M_ZaiCFChoseiKamokuDataRow.Item(ChoseiKamokuCode)).Equals(String.Empty) Then
                     M_ZaiCFChoseiKamokuDataRow.AcceptChanges()
                 End If
             Next
@@ -1268,11 +1270,11 @@ Public Class frmZaiCfChoseiKamokuInput
             Dim logicGW As New ServiceGateway.ZaiCfChoseiKamokuInputLogicGW
 
             logicGW.SetData(Me.UserContext, choseiKamoku)
+            choseiKamoku.AcceptChanges()
             ' An emptied view is rebuilt before the output dialog opens.
             If choseiKamoku.M_ZaiCFChoseiKamoku.DefaultView.Count = 0 Then
                 SetSheetData()
             End If
-            choseiKamoku.AcceptChanges()
 
             Using frmOutput As New frmZaiCfChoseiKamokuOutput
                 FormController.Instance.ShowDialog(frmOutput, Me, Nothing)
@@ -1799,7 +1801,7 @@ Public Class frmZaiCfChoseiKamokuInput
 
         For Each rowZaiKbnNameInfo As Zai.Fw.Data.ZaiKbnNameInfoData.M_ZaiKbnNameInfoRow In zaiKbnNameInfo.M_ZaiKbnNameInfo.Select
 
-            comboEditor.Items.Add(rowZaiKbnNameInfo.NKbnNameItemName1)
+            comboEditor.Items.Add(rowZaiKbnNameInfo.KbnNameItemName1)
 
             Select Case rowZaiKbnNameInfo.KbnNameItemID
 
