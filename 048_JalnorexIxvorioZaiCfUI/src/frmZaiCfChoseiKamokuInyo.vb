@@ -532,7 +532,7 @@ Public Class frmZaiCfChoseiKamokuInyo
                     shtKamokuList.Focus()
                 ElseIf e.Shift Then
                     If activeRowIndex = 0 Then
-                        shtKamokuList.FindForm.SelectNextControl(shtKamokuList, True, True, True, True)
+                        shtKamokuList.FindForm.SelectNextControl(shtKamokuList, False, True, True, True)
                     Else
                         shtKamokuList.ActivePosition = New GrapeCity.Win.ElTabelle.Position(InyoKbnColum, activeRowIndex - 1)
                         shtKamokuList.Focus()
@@ -848,6 +848,9 @@ Public Class frmZaiCfChoseiKamokuInyo
                                                     MessageBoxButtons.OK, _
                                                     MessageBoxIcon.Error, _
                                                     False)
+        Finally
+            isRowDelete = False
+            shtKamokuList.Redraw = True
         End Try
 
     End Sub
@@ -1201,7 +1204,7 @@ Public Class frmZaiCfChoseiKamokuInyo
                                            = guiHojoGuide.GetHojoNaibuID _
                                                           (shtKamokuList(HojoKamokuCodeColum, i).Text)
 
-                        If selectRow.NHojoNaibuID IsNot HojoKamokuNaibuID Then
+                        If Not Object.Equals(selectRow.NHojoNaibuID, HojoKamokuNaibuID) Then
                             selectRow.NHojoNaibuID = HojoKamokuNaibuID
                         End If
                     Else
