@@ -421,7 +421,7 @@ Public Class frmZaiCfChoseiKamokuShukeiCheck
                 ElseIf e.Shift Then
                     ' 事由の先頭の行なら抜ける
                     If row = 0 Then
-                        shtKamokuList.FindForm().SelectNextControl(shtKamokuList, True, True, True, True)
+                        shtKamokuList.FindForm().SelectNextControl(shtKamokuList, False, True, True, True)
                     Else
                         ' その他の場合、事由にフォーカス
                         shtKamokuList.ActivePosition = New Position(colChoseiCode, row - 1)
@@ -798,12 +798,12 @@ Public Class frmZaiCfChoseiKamokuShukeiCheck
                 ElseIf shtKamokuList.Rows.Count > 1 Then
                     ' アクティブ行を削除
                     Dim delRow As Integer = shtKamokuList.ActivePosition.Row
-                    ' NextRow runs before the data row is removed, so the removed data row is the
-                    ' one at ActivePosition.Row after the move.
+                    ' NextRow runs before the data row is removed, and the removed data row is the
+                    ' one at delRow, matching the removed sheet row.
                     shtKamokuList.RemoveRow(delRow, False)
                     shtKamokuList.KeyAction(KeyAction.NextRow)
 
-                    choseiKamokuInyoSetteiData.CZaiCfChoseiKamokuInyoShosaiSetteiShukeiCheckData.RemoveCZaiCfChoseiKamokuInyoShosaiSetteiShukeiCheckDataRow(choseiKamokuInyoSetteiData.CZaiCfChoseiKamokuInyoShosaiSetteiShukeiCheckData.Item(shtKamokuList.ActivePosition.Row))
+                    choseiKamokuInyoSetteiData.CZaiCfChoseiKamokuInyoShosaiSetteiShukeiCheckData.RemoveCZaiCfChoseiKamokuInyoShosaiSetteiShukeiCheckDataRow(choseiKamokuInyoSetteiData.CZaiCfChoseiKamokuInyoShosaiSetteiShukeiCheckData.Item(delRow))
                 End If
 
                 ' シートを再描画する
@@ -939,7 +939,7 @@ Public Class frmZaiCfChoseiKamokuShukeiCheck
                     ' 空行を削除
                     Dim delRow As Integer = shtKamokuList.ActivePosition.Row
                     shtKamokuList.RemoveRow(i, False)
-                    choseiKamokuInyoSetteiData.CZaiCfChoseiKamokuInyoShosaiSetteiShukeiCheckData.RemoveCZaiCfChoseiKamokuInyoShosaiSetteiShukeiCheckDataRow(choseiKamokuInyoSetteiData.CZaiCfChoseiKamokuInyoShosaiSetteiShukeiCheckData.Item(shtKamokuList.ActivePosition.Row))
+                    choseiKamokuInyoSetteiData.CZaiCfChoseiKamokuInyoShosaiSetteiShukeiCheckData.RemoveCZaiCfChoseiKamokuInyoShosaiSetteiShukeiCheckDataRow(choseiKamokuInyoSetteiData.CZaiCfChoseiKamokuInyoShosaiSetteiShukeiCheckData.Item(i))
                 End If
                 lastRow -= 1
             Else
@@ -980,8 +980,9 @@ Public Class frmZaiCfChoseiKamokuShukeiCheck
         ' 詳細設定親フォームからデータを取得
         Dim detailSettei As frmZaiCfChoseiKamokuShosaiSettei = CType(Me.ParentForm, frmZaiCfChoseiKamokuShosaiSettei)
 
-        ' With no rows, bikoData on the parent form is left as it was.
+        ' With no rows, bikoData on the parent form is cleared.
         If choseiKamokuInyoSetteiData.CZaiCfChoseiKamokuInyoShosaiSetteiShukeiCheckData.Rows.Count = 0 Then
+            detailSettei.bikoData = String.Empty
             Exit Sub
         End If
         Dim sb As New StringBuilder
