@@ -33,8 +33,8 @@ Partial Public Class frmZaiCfKamokuInput
     Private Sub frmZaiCfKamokuInput_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Try
 
-            ' Raised before anything is populated and cleared only after every step below has
-            ' run.
+            ' Raised before anything is populated and cleared once every step below has run,
+            ' or when a step fails.
             nodeEventStopFlg = True
             furigana = New GrapeCity.Win.ElTabelle.ImeHandler
 
@@ -111,6 +111,8 @@ Partial Public Class frmZaiCfKamokuInput
             ' The error is only shown, so the form still opens with whatever was loaded before
             ' the failure.
             UIUtil.ShowErrorMessage("画面をロードするときにエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            shtKamokuList.Redraw = True
+            nodeEventStopFlg = False
         End Try
     End Sub
 
