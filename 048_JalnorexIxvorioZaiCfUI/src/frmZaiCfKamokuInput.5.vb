@@ -44,8 +44,8 @@ Partial Public Class frmZaiCfKamokuInput
                 ' The new total target is the first row that matches this filter: a later
                 ' heading (kind 1) under the same parent, or a kind 4 row. At least one row
                 ' must match, or DefaultView(0) fails.
-                Me.cfKamokuData.M_ZaiCFKamoku.DefaultView.RowFilter = "(DisplayOrder > " & selectDisplayOrder & ") AND (MidashiCFKamokuNaibuID = " _
-                                                                    & selectMidashiID & " AND MidashiMeisaiKbn = 1 ) OR MidashiMeisaiKbn = 4"
+                Me.cfKamokuData.M_ZaiCFKamoku.DefaultView.RowFilter = "(DisplayOrder > " & selectDisplayOrder & ") AND ((MidashiCFKamokuNaibuID = " _
+                                                                    & selectMidashiID & " AND MidashiMeisaiKbn = 1 ) OR MidashiMeisaiKbn = 4)"
                 nextMidashiID = NullReplace.NInt(Me.cfKamokuData.M_ZaiCFKamoku.DefaultView(0)("CFKamokuNaibuID"))
                 Me.cfKamokuData.M_ZaiCFKamoku.DefaultView.RowFilter = String.Empty
                 Me.cfKamokuData.M_ZaiCFKamoku.DefaultView.RowFilter = "MidashiCFKamokuNaibuID = " & selectMidashiID _
