@@ -128,7 +128,7 @@ Partial Public Class frmZaiCfKamokuInput
                     End If
 
                     '引用
-                    If Not (shtKamokuList(6, i).Text.Equals(cfKamokuInyoSetteiRow(0).InyoKbn)) Then
+                    If Not (ConvertInyoKbnNameToInyoKbn(shtKamokuList(6, i).Text).Equals(NStr(cfKamokuInyoSetteiRow(0).InyoKbn))) Then
                         Dim inyouItem As String = ConvertInyoKbnNameToInyoKbn(shtKamokuList(6, i).Text)
                         If inyouItem.Equals(String.Empty) Then
                             cfKamokuInyoSetteiRow(0).NInyoKbn = DBNull.Value 'Null設定
