@@ -339,7 +339,7 @@ Partial Public Class frmZaiCfKamokuInput
             strHojoName = Me.guiHojoGuide.GetHojoName(Me.guiHojoGuide.GetHojoNaibuID(shtKamokuList(col, row).Text))
 
             Dim hojoKamokuCode As String = shtKamokuList(col, row).Text
-            Dim countSpace As Integer = -1
+            Dim countSpace As Integer = 0
             Dim spaceHojoName As String
             For charPos As Integer = 0 To hojoKamokuCode.Length - 1
                 If (hojoKamokuCode.ToCharArray()(charPos).Equals(" "c)) Then
