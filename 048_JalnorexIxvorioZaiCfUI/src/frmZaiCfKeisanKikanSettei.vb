@@ -588,7 +588,7 @@ Partial Public Class frmZaiCfKeisanKikanSettei
         End If
 
         '計算期間
-        txtKeisanTsukiFrom.Text = (getFromKeisanTsuki(KeisanKikanInfo.KeisanKikankbn, tempTsuki)).ToString
+        txtKeisanTsukiFrom.Text = (getFromKeisanTsuki("1", tempTsuki)).ToString
     End Sub
 
     ''' <summary>
