@@ -363,8 +363,8 @@ NEXTPAGE:
         End Try
         ' Each pass through NEXTPAGE prints one page. meisaiNo carries over between passes, so
         ' the next page resumes at the first entry not yet printed. loopFlag is set only after
-        ' the last entry, so the loop ends only there.
-        If Not loopFlag Then GoTo NEXTPAGE
+        ' the last entry, so the loop ends there, or when there are no entries at all.
+        If Not loopFlag AndAlso meisaiNo < rptData.DaichoMeisaiDs.C_ZaiDaichoMeisai.Count Then GoTo NEXTPAGE
     End Sub
 
 #End Region
