@@ -129,7 +129,7 @@ Public Class ZaiHjNenkanShukeiOutputCreateLogic
         Dim hvaShohizeiKamokuRow As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow = Nothing
         Dim karihrShohizeiKamokuRow As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow = Nothing
         ' These rows stay Nothing when no element row or account matches the tax receivable or tax
-        ' payable identifiers. They are read below whenever DirectDebitKbn is "1".
+        ' payable identifiers. They are read below, when set, whenever DirectDebitKbn is "1".
         yosoShikibetsuRows = CType(zaiYosoShikibetsu.M_ZaiYosoShikibetsu.Select("KamokuKbn = '0' AND YosoShikibetsuID = 'KariukeShohizei'"), _
                                 ZaiYosoShikibetsuData.M_ZaiYosoShikibetsuRow())
 
@@ -492,7 +492,7 @@ Public Class ZaiHjNenkanShukeiOutputCreateLogic
                 If row.IsMenzei = False Then
                     'ダイレクト振込の場合
                     If zaiBasicDs.M_ZaiBasicInfo(0).DirectDebitKbn = "1" Then
-                        If IsCodeRange(hvaShohizeiKamokuRow.KamokuCode, String.Empty, hvaShohizeiKamokuRow.HojoShiyoKbn, nenkanShukeiInputData) Then
+                        If hvaShohizeiKamokuRow IsNot Nothing AndAlso IsCodeRange(hvaShohizeiKamokuRow.KamokuCode, String.Empty, hvaShohizeiKamokuRow.HojoShiyoKbn, nenkanShukeiInputData) Then
                             iSeifu = If(hvaShohizeiKamokuRow.TotalSeifuKbn.Equals("P"), 1, -1)
                             If hvaShohizeiKamokuRow.KariKashiKbn.Equals("0") Then
                                 iKariKingaku = iKariKingaku + (row.KariKariUkeShohizei * iSeifu)
@@ -502,7 +502,7 @@ Public Class ZaiHjNenkanShukeiOutputCreateLogic
                                 iKashiKingaku = iKashiKingaku + (row.KashiKariUkeShohizei * iSeifu)
                             End If
                         End If
-                        If IsCodeRange(karihrShohizeiKamokuRow.KamokuCode, String.Empty, karihrShohizeiKamokuRow.HojoShiyoKbn, nenkanShukeiInputData) Then
+                        If karihrShohizeiKamokuRow IsNot Nothing AndAlso IsCodeRange(karihrShohizeiKamokuRow.KamokuCode, String.Empty, karihrShohizeiKamokuRow.HojoShiyoKbn, nenkanShukeiInputData) Then
                             iSeifu = If(karihrShohizeiKamokuRow.TotalSeifuKbn.Equals("P"), 1, -1)
                             If karihrShohizeiKamokuRow.KariKashiKbn.Equals("0") Then
                                 iKariKingaku = iKariKingaku + (row.KariKariBaraiShohizei * iSeifu)
