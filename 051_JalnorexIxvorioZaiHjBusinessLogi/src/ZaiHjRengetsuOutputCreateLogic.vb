@@ -841,12 +841,13 @@ Public Class ZaiHjRengetsuOutputCreateLogic
         For Each meisaiRow As CZaiRengetsuOutputMeisaiData.C_ZaiRengetsuOutputMeisaiRow In mesaiData.C_ZaiRengetsuOutputMeisai
             meisaiRow.KishuZandaka = Math.RoundDownAfterPoint(meisaiRow.KishuZandaka / 1000, 0)
             For tsukiIndex = 1 To tsukiMax
-                ' All twelve months are rewritten, including months MakeMeisai set to DBNull.
-                ' Those months then hold whatever NDec yields for DBNull, divided by 1000.
-                meisaiRow.Item(KarikataHasseiGakuM & tsukiIndex.ToString) = Math.RoundDownAfterPoint(NDec(meisaiRow.Item(KarikataHasseiGakuM & tsukiIndex.ToString)) / 1000, 0)
-                meisaiRow.Item(KashikataHasseiGakuM & tsukiIndex.ToString) = Math.RoundDownAfterPoint(NDec(meisaiRow.Item(KashikataHasseiGakuM & tsukiIndex.ToString)) / 1000, 0)
-                meisaiRow.Item(HasseiGakuM & tsukiIndex.ToString) = Math.RoundDownAfterPoint(NDec(meisaiRow.Item(HasseiGakuM & tsukiIndex.ToString)) / 1000, 0)
-                meisaiRow.Item(ZandakaM & tsukiIndex.ToString) = Math.RoundDownAfterPoint(NDec(meisaiRow.Item(ZandakaM & tsukiIndex.ToString)) / 1000, 0)
+                ' Months MakeMeisai set to DBNull are left empty, as in yen output.
+                If Not meisaiRow.IsNull(KarikataHasseiGakuM & tsukiIndex.ToString) Then
+                    meisaiRow.Item(KarikataHasseiGakuM & tsukiIndex.ToString) = Math.RoundDownAfterPoint(NDec(meisaiRow.Item(KarikataHasseiGakuM & tsukiIndex.ToString)) / 1000, 0)
+                    meisaiRow.Item(KashikataHasseiGakuM & tsukiIndex.ToString) = Math.RoundDownAfterPoint(NDec(meisaiRow.Item(KashikataHasseiGakuM & tsukiIndex.ToString)) / 1000, 0)
+                    meisaiRow.Item(HasseiGakuM & tsukiIndex.ToString) = Math.RoundDownAfterPoint(NDec(meisaiRow.Item(HasseiGakuM & tsukiIndex.ToString)) / 1000, 0)
+                    meisaiRow.Item(ZandakaM & tsukiIndex.ToString) = Math.RoundDownAfterPoint(NDec(meisaiRow.Item(ZandakaM & tsukiIndex.ToString)) / 1000, 0)
+                End If
 
             Next
             meisaiRow.KarikataRuikei = Math.RoundDownAfterPoint(meisaiRow.KarikataRuikei / 1000, 0)
@@ -865,10 +866,12 @@ Public Class ZaiHjRengetsuOutputCreateLogic
         For Each gokeiRow As CZaiRengetsuOutputGokeiData.C_ZaiRengetsuOutputGokeiRow In gokeiData.C_ZaiRengetsuOutputGokei '件数分のループ
             gokeiRow.KishuZandaka = Math.RoundDownAfterPoint(gokeiRow.KishuZandaka / 1000, 0)
             For tsukiIndex = 1 To tsukiMax '月数分のループ
-                gokeiRow.Item(KarikataHasseiGakuM & tsukiIndex.ToString) = Math.RoundDownAfterPoint(NDec(gokeiRow.Item(KarikataHasseiGakuM & tsukiIndex.ToString)) / 1000, 0)
-                gokeiRow.Item(KashikataHasseiGakuM & tsukiIndex.ToString) = Math.RoundDownAfterPoint(NDec(gokeiRow.Item(KashikataHasseiGakuM & tsukiIndex.ToString)) / 1000, 0)
-                gokeiRow.Item(HasseiGakuM & tsukiIndex.ToString) = Math.RoundDownAfterPoint(NDec(gokeiRow.Item(HasseiGakuM & tsukiIndex.ToString)) / 1000, 0)
-                gokeiRow.Item(ZandakaM & tsukiIndex.ToString) = Math.RoundDownAfterPoint(NDec(gokeiRow.Item(ZandakaM & tsukiIndex.ToString)) / 1000, 0)
+                If Not gokeiRow.IsNull(KarikataHasseiGakuM & tsukiIndex.ToString) Then
+                    gokeiRow.Item(KarikataHasseiGakuM & tsukiIndex.ToString) = Math.RoundDownAfterPoint(NDec(gokeiRow.Item(KarikataHasseiGakuM & tsukiIndex.ToString)) / 1000, 0)
+                    gokeiRow.Item(KashikataHasseiGakuM & tsukiIndex.ToString) = Math.RoundDownAfterPoint(NDec(gokeiRow.Item(KashikataHasseiGakuM & tsukiIndex.ToString)) / 1000, 0)
+                    gokeiRow.Item(HasseiGakuM & tsukiIndex.ToString) = Math.RoundDownAfterPoint(NDec(gokeiRow.Item(HasseiGakuM & tsukiIndex.ToString)) / 1000, 0)
+                    gokeiRow.Item(ZandakaM & tsukiIndex.ToString) = Math.RoundDownAfterPoint(NDec(gokeiRow.Item(ZandakaM & tsukiIndex.ToString)) / 1000, 0)
+                End If
             Next
 
             gokeiRow.KarikataRuikei = Math.RoundDownAfterPoint(gokeiRow.KarikataRuikei / 1000, 0)
