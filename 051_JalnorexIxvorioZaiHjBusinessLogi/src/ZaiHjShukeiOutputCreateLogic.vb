@@ -13,9 +13,8 @@ Imports System.Text
 
 ''' <summary>
 ''' Builds header and detail data for the monthly account-total report. Inputs are copied into
-''' fields and read by every helper. The account and sub-account tables are filled by ImportRow
-''' and nothing clears them, so a second CreateReportData call on the same instance appends to
-''' the rows left by the first.
+''' fields and read by every helper. The account and sub-account tables are cleared and then
+''' filled by ImportRow on every CreateReportData call, so each call starts from empty tables.
 ''' </summary>
 <Framework.Library.Attribute.ClassVersionAttribute("1.3.0")> _
 Public Class ZaiHjShukeiOutputCreateLogic
@@ -305,6 +304,7 @@ Public Class ZaiHjShukeiOutputCreateLogic
     End Function
 
     Private Sub SelectKamokuRow(ByVal ZandakaData As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow())
+        m_KamokuRowData.Tables(0).Clear()
         For Each row As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow In ZandakaData
             ' An empty HojoCode marks an account-level row.
             If row.HojoCode = String.Empty Then
@@ -314,6 +314,7 @@ Public Class ZaiHjShukeiOutputCreateLogic
     End Sub
 
     Private Sub SelectHojoKamokuRow(ByVal ZandakaData As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow())
+        m_HojoKamokuRowData.Tables(0).Clear()
         For Each row As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow In ZandakaData
             If row.HojoCode <> String.Empty Then
                 m_HojoKamokuRowData.Tables(0).ImportRow(row)
