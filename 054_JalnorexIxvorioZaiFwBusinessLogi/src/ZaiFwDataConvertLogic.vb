@@ -217,8 +217,8 @@ Public Class ZaiFwDataConvertLogic
                             {"ZaiFwConvertToVerR05_1ByTopMenu.sql"}, _
                             String.Empty, _
                             userContext.User.UserID, _
-                            Nothing, _
-                            Nothing, _
+                            con, _
+                            trans, _
                             0)
     End Function
 
