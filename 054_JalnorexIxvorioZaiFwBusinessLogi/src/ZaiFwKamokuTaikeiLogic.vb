@@ -55,7 +55,7 @@ Public Class ZaiFwKamokuTaikeiLogic
                 'コミット
                 tran.Commit()
             Catch e As Exception
-                tran.Rollback()
+                If tran IsNot Nothing Then tran.Rollback()
                 Throw New Exception("アップデート処理に失敗しました", e)
             Finally
                 If tran IsNot Nothing Then
@@ -149,7 +149,7 @@ Public Class ZaiFwKamokuTaikeiLogic
         Catch e As Exception
             ' Undoes both the delete and the insert, so the target keeps its earlier rows on
             ' failure.
-            tran.Rollback()
+            If tran IsNot Nothing Then tran.Rollback()
             Throw New Exception("原本複写処理に失敗しました", e)
         Finally
             If tran IsNot Nothing Then
