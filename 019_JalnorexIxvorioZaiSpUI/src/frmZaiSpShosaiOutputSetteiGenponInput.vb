@@ -166,6 +166,8 @@ Public Class frmZaiSpShosaiOutputSetteiGenponInput
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("詳細出力設定登録・訂正(原本)画面の初期処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+        Finally
+            shtChohyoBetuSetteiInfo.Redraw = True
         End Try
 
     End Sub
