@@ -112,6 +112,8 @@ Imports Jalnorex.Ixvorio.Framework.UI
             UIUtil.ShowErrorMessage("内訳表題設定画面の初期処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
             ' After a load error the form stays open with whatever rows were filled so far.
             Return
+        Finally
+            shtUchiwakeTitleSettei.Redraw = True
         End Try
 
     End Sub
