@@ -138,7 +138,9 @@ Public Class frmZaiSpUchiwakeTitleGenponSettei
             '入力された表題テキストを格納する
             For intLoop As Integer = 0 To Me.shtUchiwakeTitleSettei.MaxRows - 1
                 With Me.ZaiGokeiUchiwakeGenpon.M_ZaiGokeiUchiwakeGenpon(intLoop)
-                    .NUchiwakeHyodai = Me.shtUchiwakeTitleSettei.GetDBValue(New GrapeCity.Win.ElTabelle.Position(0, intLoop))
+                    If .UchiwakeNumber <> 10 Then
+                        .NUchiwakeHyodai = Me.shtUchiwakeTitleSettei.GetDBValue(New GrapeCity.Win.ElTabelle.Position(0, intLoop))
+                    End If
                 End With
             Next
 
