@@ -140,6 +140,39 @@ Public Class M3CfChoseiKamokuInputTests
     End Sub
 
     ''' <summary>
+    ''' 行削除 (F8) answered いいえ on the row F6 added, then that row typed: the account is saved as the screen closes
+    ''' (F8 saves the rows first, and the blank row it left out stays a row to insert).
+    ''' </summary>
+    <Fact>
+    Public Sub F8DeclinedOnTheAddedRowStillSavesItOnceTyped()
+        Dim job As BMenuJob = Nothing
+        job = New BMenuJob(Function(f) job.Messages.Count > 0 AndAlso job.Messages.Last().Contains("削除します。よろしいですか？") AndAlso BMenuJob.No(f))
+        Dim named As String = "SELECT ChoseiKamokuName FROM M_ZaiCFChoseiKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChoseiInputKbn = '01' AND ChoseiKamokuCode = @p0"
+        Try
+            Db.Exec("INSERT INTO M_ZaiCFChoseiKamoku (JimushoID, NaibuID, ChoseiInputKbn, ChoseiKamokuNaibuID, DisplayOrder, ChoseiKamokuCode, ChoseiKamokuName, ChoseiKamokuKbn, DeleteKahiKbn, Biko, Kingaku) VALUES ('0001', 1, '01', 9847, 0, '0005', N'CHOSEI0', '1', 1, '', 0)")
+            CCfCashFlowOn.Run("1", Sub() job.Run("mnuCfChoseiKamokuInput", Sub(screen)
+                                                                                DirectCast(screen.Controls.Find("txtChoseiKbn", True).Single(), TextBoxBase).SelectAll()
+                                                                                PMsPage01JobTests.KeyIn(screen, "01~")
+                                                                                BMenuJob.Press(screen, 6)
+                                                                                Dim sheet = DirectCast(screen.Controls.Find("shtChoseiKamokuList", True).Single(), JalnorexSheetEx)
+                                                                                sheet.Focus()
+                                                                                sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(0, 1)
+                                                                                Application.DoEvents()
+                                                                                BMenuJob.Press(screen, 8)
+                                                                                sheet.Focus()
+                                                                                sheet.ActivePosition = New GrapeCity.Win.ElTabelle.Position(0, 1)
+                                                                                PMsPage01JobTests.KeyIn(screen, "71~CHOSEI4~")
+                                                                                BMenuJob.Press(screen, 12)
+                                                                            End Sub))
+            Assert.Contains(job.Messages, Function(m) m.Contains("削除します。よろしいですか？"))
+            Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+            Assert.Equal("CHOSEI4", Db.Scalar(named, "0071"))
+        Finally
+            Db.Exec("DELETE FROM M_ZaiCFChoseiKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChoseiKamokuCode IN ('0005', '0071')")
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' 出力指示 (F9) of 08-42 from its menu button: the print dialog's PDF and 印刷 (F9) print the adjustment account
     ''' list (ZaiCfChoseiKamokuOutputEdit, which no part held): the test's account by its category, name and kind (入力).
     ''' </summary>
