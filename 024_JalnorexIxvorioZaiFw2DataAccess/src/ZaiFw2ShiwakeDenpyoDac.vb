@@ -322,7 +322,7 @@ Public Class ZaiFw2ShiwakeDenpyoDac
             ' column in table order. Adding or reordering a history column means editing this
             ' list.
             sbSql.Append("INSERT INTO M_ZaiHistory ")
-            sbSql.Append(" SELECT t0.JimushoID,t0.NaibuID,t0.SerialNumber,t1.Renban,")
+            sbSql.Append(" SELECT t0.JimushoID,t0.NaibuID,t0.SerialNumber,ISNULL(t1.Renban, 1),")
             ' Each copied row is stamped ActionKbn '2' and DeleteKbn 1, with the operating
             ' user and the server's current time.
             sbSql.Append("     '2' AS ActionKbn,@UserID,GETDATE(),@ActionKinoKbn,")
@@ -340,7 +340,7 @@ Public Class ZaiFw2ShiwakeDenpyoDac
             sbSql.Append("LEFT OUTER JOIN(")
             ' This gives the next history sequence per voucher serial. If a serial already has
             ' Renban 1 and 2 in M_ZaiHistory, the new row gets 3. The subquery only has rows
-            ' for serials that already appear in the history table.
+            ' for serials that already appear in the history table; a serial with none gets 1.
             sbSql.Append("     SELECT	JimushoID,NaibuID,SerialNumber,MAX(Renban)+1 AS Renban ")
             sbSql.Append("     FROM	M_ZaiHistory ")
             sbSql.Append("     WHERE	JimushoID=@JimushoID AND NaibuID=@NaibuID ")
