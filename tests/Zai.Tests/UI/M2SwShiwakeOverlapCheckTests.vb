@@ -25,7 +25,7 @@ Namespace UI
             Return user
         End Function
 
-        Private Shared Sub Voucher(ByVal serial As Integer)
+        Private Shared Sub Voucher(ByVal serial As Integer, Optional ByVal history As Boolean = True)
             Dim ds As New ZaiShiwakeDenpyoData()
             Dim row = ds.M_ZaiShiwakeDenpyo.NewM_ZaiShiwakeDenpyoRow()
             row.JimushoID = "0001"
@@ -47,7 +47,7 @@ Namespace UI
             ds.M_ZaiShiwakeDenpyo.AddM_ZaiShiwakeDenpyoRow(row)
             Call New ZaiShiwakeDenpyoDac().InsertInfo(ds, UserID:="zai01")
             ' A voucher entered through the journal screens has its first history row; the deletion adds the next one.
-            Call New ZaiSwHistoryDac().InsertInfoToNewHistry(Context(), row, "1", "1")
+            If history Then Call New ZaiSwHistoryDac().InsertInfoToNewHistry(Context(), row, "1", "1")
         End Sub
 
         Private Shared Function IsDeleted(ByVal serial As Integer) As Boolean
@@ -66,6 +66,24 @@ Namespace UI
             Finally
                 Call New ZaiShiwakeDenpyoDac().DeleteInfo("0001", 1, 9811)
                 Call New ZaiShiwakeDenpyoDac().DeleteInfo("0001", 1, 9812)
+            End Try
+        End Sub
+
+        ''' <summary>A ticked repeat that has no history row yet is deleted too, its history starting at 1.</summary>
+        <Fact>
+        Public Sub TheTickedRepeatWithoutHistoryIsDeleted()
+            Voucher(9815)
+            Voucher(9816, history:=False)
+            Try
+                Call New ZaiSwShiwakeOverlapCheckBusinessLogic().DeleteDenpyo(Context(), 10, False, New List(Of Integer) From {9816})
+
+                Assert.False(IsDeleted(9815))
+                Assert.True(IsDeleted(9816))
+                Assert.Equal(1, CInt(Db.Scalar("SELECT Renban FROM M_ZaiHistory WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 9816")))
+            Finally
+                Call New ZaiShiwakeDenpyoDac().DeleteInfo("0001", 1, 9815)
+                Call New ZaiShiwakeDenpyoDac().DeleteInfo("0001", 1, 9816)
+                Db.Exec("DELETE FROM M_ZaiHistory WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (9815, 9816)")
             End Try
         End Sub
 
