@@ -87,6 +87,38 @@ Public Class M4SpShiwakeEraseJobTests
         Assert.True(CInt(left) = 0, String.Join(" | ", job.Messages))
     End Sub
 
+    ''' <summary>
+    ''' As above, the month's voucher one that has no history row yet (No. 78, 4/20, 131 to 511, 500, stored without the
+    ''' journal screens): it is erased, its history starting at 1.
+    ''' </summary>
+    <Fact>
+    Public Sub F10ErasesTheChosenMonthsVoucherWithoutHistory()
+        Dim job As BMenuJob = Nothing
+        job = New BMenuJob(Function(f) Not TypeOf f Is Jalnorex.Ixvorio.Framework.UI.FormBase AndAlso job.Messages.Last().Contains("元に戻せません") AndAlso BMenuJob.No(f))
+        Dim left As Object, renban As Object
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES (@p0, @p1, @p2, 0, '0', 78, @p3, 2, 500, 5, 500, 500)",
+                     "0001", 1, LiveSerial, New Date(2026, 4, 20))
+                job.Run("mnuSpShiwakeErase", Sub(screen)
+                                                 DirectCast(screen.Controls.Find("optEraseObject0", True).Single(), RadioButton).PerformClick()
+                                                 DirectCast(screen.Controls.Find("optAllDelete1", True).Single(), RadioButton).PerformClick()
+                                                 BMenuJob.Type(screen.Controls.Find("uclMonth", True).Single().Controls.Find("txtTsukiAppoint", True).Single(), "4")
+                                                 BMenuJob.Press(screen, 10)
+                                             End Sub)
+                left = Db.Scalar("SELECT COUNT(*) FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", LiveSerial)
+                renban = Db.Scalar("SELECT Renban FROM M_ZaiHistory WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", LiveSerial)
+            Finally
+                Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = @p0 AND NaibuID = @p1 AND SerialNumber = @p2", "0001", 1, LiveSerial)
+                Exec(con, "DELETE FROM M_ZaiHistory WHERE JimushoID = @p0 AND NaibuID = @p1 AND SerialNumber = @p2", "0001", 1, LiveSerial)
+            End Try
+        End Using
+        Assert.Empty(job.Errors)
+        Assert.True(CInt(left) = 0, String.Join(" | ", job.Messages))
+        Assert.Equal(1, CInt(renban))
+    End Sub
+
     Private Shared Function Count(ByVal con As SqlConnection) As Object
         Using cmd As New SqlCommand("SELECT COUNT(*) FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND DenpyoNumber = 79 AND Kingaku = 500", con)
             Return cmd.ExecuteScalar()
