@@ -1128,7 +1128,7 @@ Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogic
 
                     ' A zero budget sum gives 0 instead of a division.
                     If decWariai <> 0 Then
-                        sonnekiMeisaiRow.Wariai = Framework.Library.Math.RoundDown(sonnekiMeisaiRow.RuikeiKingaku() / decWariai * 100, 2)
+                        sonnekiMeisaiRow.Wariai = Framework.Library.Math.RoundDown(sonnekiMeisaiRow.RuikeiKingaku() * decHantei / decWariai * 100, 2)
 
                     Else
                         sonnekiMeisaiRow.Wariai = 0D
@@ -1139,7 +1139,7 @@ Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogic
                     ' For the closing month, the annual budget is the denominator instead of a
                     ' sum of months.
                     If NullReplace.NDec(kamokuYosanDataRow(0).NenYosanGaku) <> 0 Then
-                        sonnekiMeisaiRow.Wariai = Framework.Library.Math.RoundDown(sonnekiMeisaiRow.RuikeiKingaku() / NullReplace.NDec(kamokuYosanDataRow(0).NenYosanGaku) * 100, 2)
+                        sonnekiMeisaiRow.Wariai = Framework.Library.Math.RoundDown(sonnekiMeisaiRow.RuikeiKingaku() * decHantei / NullReplace.NDec(kamokuYosanDataRow(0).NenYosanGaku) * 100, 2)
 
                     Else
                         sonnekiMeisaiRow.Wariai = 0D
@@ -1610,7 +1610,7 @@ Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogic
                     Next
 
                     If decWariai <> 0 Then
-                        sonnekiMeisaiRow.Wariai = Framework.Library.Math.RoundDown(sonnekiMeisaiRow.RuikeiKingaku() / decWariai * 100, 2)
+                        sonnekiMeisaiRow.Wariai = Framework.Library.Math.RoundDown(sonnekiMeisaiRow.RuikeiKingaku() * decHantei / decWariai * 100, 2)
 
                     Else
                         sonnekiMeisaiRow.Wariai = 0D
@@ -1619,7 +1619,7 @@ Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogic
                 Else
 
                     If NullReplace.NDec(gokeiYosanDataRow(0).NenYosanGaku) <> 0 Then
-                        sonnekiMeisaiRow.Wariai = Framework.Library.Math.RoundDown(sonnekiMeisaiRow.RuikeiKingaku() / NullReplace.NDec(gokeiYosanDataRow(0).NenYosanGaku) * 100, 2)
+                        sonnekiMeisaiRow.Wariai = Framework.Library.Math.RoundDown(sonnekiMeisaiRow.RuikeiKingaku() * decHantei / NullReplace.NDec(gokeiYosanDataRow(0).NenYosanGaku) * 100, 2)
 
                     Else
                         sonnekiMeisaiRow.Wariai = 0D
@@ -1790,7 +1790,7 @@ Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogic
                         '発生金額の計算処理
                         sonnekiMeisaiRow.Kingaku12 = (NullReplace.NDec(gokeiZanDataRow(0)("HasseiGaku12" & kessan)) + NullReplace.NDec(gokeiZanDataRow(0)("HasseiGaku13" & kessan))) * decHantei
 
-                        If NullReplace.NDec(sonnekiMeisaiRow.Kingaku12) <> 0 AndAlso NullReplace.NDec(gokeiYosanDataRow(0).NenYosanGaku) <> 0 Then
+                        If NullReplace.NDec(sonnekiMeisaiRow.Kingaku12) <> 0 AndAlso NullReplace.NDec(gokeiYosanDataRow(0).YosanGaku12) <> 0 Then
 
                             If chohyoOrderExRow.HyoKbn = 1 Then
                                 '営業の場合
@@ -1800,9 +1800,9 @@ Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogic
                                     Case 1 To 7, 16, 48, 49, 51, 53
                                         '1-7,16,48,49,51,53
 
-                                        If NullReplace.NDec(gokeiYosanDataRow(0).NenYosanGaku) <> 0 Then
+                                        If NullReplace.NDec(gokeiYosanDataRow(0).YosanGaku12) <> 0 Then
 
-                                            decWariai = ((NullReplace.NDec(gokeiZanDataRow(0)("HasseiGaku12" & kessan)) + NullReplace.NDec(gokeiZanDataRow(0)("HasseiGaku13" & kessan))) / NullReplace.NDec(gokeiYosanDataRow(0).NenYosanGaku)) * 100
+                                            decWariai = ((NullReplace.NDec(gokeiZanDataRow(0)("HasseiGaku12" & kessan)) + NullReplace.NDec(gokeiZanDataRow(0)("HasseiGaku13" & kessan))) / NullReplace.NDec(gokeiYosanDataRow(0).YosanGaku12)) * 100
 
                                             If decWariai < 80 Then
                                                 sonnekiMeisaiRow.Chk12 = "#"
@@ -1822,9 +1822,9 @@ Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogic
                                     Case Else
                                         '上記以外
 
-                                        If NullReplace.NDec(gokeiYosanDataRow(0).NenYosanGaku) <> 0 Then
+                                        If NullReplace.NDec(gokeiYosanDataRow(0).YosanGaku12) <> 0 Then
 
-                                            decWariai = ((NullReplace.NDec(gokeiZanDataRow(0)("HasseiGaku12" & kessan)) + NullReplace.NDec(gokeiZanDataRow(0)("HasseiGaku13" & kessan))) / NullReplace.NDec(gokeiYosanDataRow(0).NenYosanGaku)) * 100
+                                            decWariai = ((NullReplace.NDec(gokeiZanDataRow(0)("HasseiGaku12" & kessan)) + NullReplace.NDec(gokeiZanDataRow(0)("HasseiGaku13" & kessan))) / NullReplace.NDec(gokeiYosanDataRow(0).YosanGaku12)) * 100
 
                                             If decWariai < 100 Then
                                                 sonnekiMeisaiRow.Chk12 = String.Empty
@@ -1845,9 +1845,9 @@ Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogic
 
                             Else
 
-                                If NullReplace.NDec(gokeiYosanDataRow(0).NenYosanGaku) <> 0 Then
+                                If NullReplace.NDec(gokeiYosanDataRow(0).YosanGaku12) <> 0 Then
 
-                                    decWariai = ((NullReplace.NDec(gokeiZanDataRow(0)("HasseiGaku12" & kessan)) + NullReplace.NDec(gokeiZanDataRow(0)("HasseiGaku13" & kessan))) / NullReplace.NDec(gokeiYosanDataRow(0).NenYosanGaku)) * 100
+                                    decWariai = ((NullReplace.NDec(gokeiZanDataRow(0)("HasseiGaku12" & kessan)) + NullReplace.NDec(gokeiZanDataRow(0)("HasseiGaku13" & kessan))) / NullReplace.NDec(gokeiYosanDataRow(0).YosanGaku12)) * 100
 
                                     If decWariai < 100 Then
                                         sonnekiMeisaiRow.Chk12 = String.Empty
@@ -2113,7 +2113,7 @@ Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogic
 
                             '分子(  発生金額 ): 分母(  予算金額) = 時間分(    z% )
                             If Not sonnekiMeisaiRow.RuikeiKingaku = 0 AndAlso Not decJikanbun = 0D Then
-                                decTsukibun = sonnekiMeisaiRow.RuikeiKingaku / decJikanbun
+                                decTsukibun = sonnekiMeisaiRow.RuikeiKingaku / decJikanbun * 100
 
                                 '評価
                                 sonnekiMeisaiRow.RuikeiChk = GetCheck(chohyoOrderExRow, decTsukibun)
@@ -2234,7 +2234,7 @@ Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogic
                             If decJikanbun <> 0 Then
 
                                 '分子(  発生金額 ): 分母(  予算金額) = メモ25(    z% )
-                                sonnekiMeisaiRow.Wariai = Framework.Library.Math.RoundDown((sonnekiMeisaiRow.RuikeiKingaku / decJikanbun) * 100, 2)
+                                sonnekiMeisaiRow.Wariai = Framework.Library.Math.RoundDown((sonnekiMeisaiRow.RuikeiKingaku * decHantei / decJikanbun) * 100, 2)
 
                                 'メモ25
                                 decJikanbun = 0D
@@ -2253,7 +2253,7 @@ Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogic
                             If Not kamokuYosanDataRow(0).NenYosanGaku = 0 Then
 
                                 '分子(  発生金額 ): 分母(  予算金額) = メモ25(    z% )
-                                sonnekiMeisaiRow.Wariai = Framework.Library.Math.RoundDown((sonnekiMeisaiRow.RuikeiKingaku / kamokuYosanDataRow(0).NenYosanGaku) * 100, 2)
+                                sonnekiMeisaiRow.Wariai = Framework.Library.Math.RoundDown((sonnekiMeisaiRow.RuikeiKingaku * decHantei / kamokuYosanDataRow(0).NenYosanGaku) * 100, 2)
 
                             Else
                                 'メモ25 = 無し
@@ -2312,7 +2312,7 @@ Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogic
 
                                 If Not sonnekiMeisaiRow.Kingaku12 = 0 AndAlso Not kamokuYosanDataRow(0).YosanGaku12 = 0 Then
 
-                                    decJikanbun = (sonnekiMeisaiRow.Kingaku12 / kamokuYosanDataRow(0).YosanGaku12) * 100
+                                    decJikanbun = (sonnekiMeisaiRow.Kingaku12 * decHantei / kamokuYosanDataRow(0).YosanGaku12) * 100
                                     sonnekiMeisaiRow.Chk12 = GetCheck(chohyoOrderExRow, decJikanbun)
 
                                 Else
@@ -2955,7 +2955,7 @@ Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogic
 
                             If decJikanbun <> 0 Then
                                 '分子(  発生金額 ): 分母(  予算金額) = メモ25(    z% )
-                                sonnekiMeisaiRow.Wariai = Framework.Library.Math.RoundDown((sonnekiMeisaiRow.RuikeiKingaku / decJikanbun) * 100, 2)
+                                sonnekiMeisaiRow.Wariai = Framework.Library.Math.RoundDown((sonnekiMeisaiRow.RuikeiKingaku * decHantei / decJikanbun) * 100, 2)
 
                                 ' For total lines, the actual row's mark goes into WariaiChk.
                                 If sonnekiMeisaiRow.RuikeiKingaku <> 0 Then
@@ -2977,7 +2977,7 @@ Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogic
                             'n月ごとの有効なし月かの判定
                             If Not gokeiYosanDataRow(0).NenYosanGaku = 0 Then
                                 '分子(  発生金額 ): 分母(  予算金額) = メモ25(    z% )
-                                sonnekiMeisaiRow.Wariai = Framework.Library.Math.RoundDown((sonnekiMeisaiRow.RuikeiKingaku / NullReplace.NDec(gokeiYosanDataRow(0).NenYosanGaku)) * 100, 2)
+                                sonnekiMeisaiRow.Wariai = Framework.Library.Math.RoundDown((sonnekiMeisaiRow.RuikeiKingaku * decHantei / NullReplace.NDec(gokeiYosanDataRow(0).NenYosanGaku)) * 100, 2)
 
                                 If sonnekiMeisaiRow.RuikeiKingaku <> 0 Then
                                     '評価
@@ -3016,7 +3016,7 @@ Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogic
 
                             If decJikanbun <> 0 Then
                                 '分子(  発生金額 ): 分母(  予算金額) = メモ25(    z% )
-                                sonnekiMeisaiRow.Wariai = Framework.Library.Math.RoundDown((sonnekiMeisaiRow.RuikeiKingaku / decJikanbun) * 100, 2)
+                                sonnekiMeisaiRow.Wariai = Framework.Library.Math.RoundDown((sonnekiMeisaiRow.RuikeiKingaku * decHantei / decJikanbun) * 100, 2)
                                 decJikanbun = 0D
 
                             Else
@@ -3029,7 +3029,7 @@ Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogic
                         Else
                             If Not gokeiYosanDataRow(0).NenYosanGaku = 0 Then
                                 '分子(  発生金額 ): 分母(  予算金額) = メモ25(    z% )
-                                sonnekiMeisaiRow.Wariai = Framework.Library.Math.RoundDown((sonnekiMeisaiRow.RuikeiKingaku / NullReplace.NDec(gokeiYosanDataRow(0).NenYosanGaku)) * 100, 2)
+                                sonnekiMeisaiRow.Wariai = Framework.Library.Math.RoundDown((sonnekiMeisaiRow.RuikeiKingaku * decHantei / NullReplace.NDec(gokeiYosanDataRow(0).NenYosanGaku)) * 100, 2)
 
                             Else
                                 'メモ25 = 無し
@@ -3079,7 +3079,7 @@ Public Class ZaiKbRengetsuSonnekihyoOutputCreateLogic
 
                                 If Not sonnekiMeisaiRow.Kingaku12 = 0 AndAlso _
                                     Not gokeiYosanDataRow(0).YosanGaku12 = 0 Then
-                                    decJikanbun = sonnekiMeisaiRow.Kingaku12 / gokeiYosanDataRow(0).YosanGaku12 * 100
+                                    decJikanbun = sonnekiMeisaiRow.Kingaku12 * decHantei / gokeiYosanDataRow(0).YosanGaku12 * 100
 
                                     sonnekiMeisaiRow.Chk12 = GetCheck(chohyoOrderExRow, decJikanbun)
                                 Else
