@@ -357,10 +357,10 @@ Public Class ZaiKbLocalBenchmarkOutputCreateLogic
             bunsekiInfo.GenkaShokyakuhi = GetNenKanzanKingaku(base42)
 
             Dim base51 As Decimal = GetGokeiKamokuZandakaKingaku(userContext, yosoData, gokeiZandakaDataToki, "JunShisan", targetField)
-            bunsekiInfo.JunShisan = GetNenKanzanKingaku(base51)
+            bunsekiInfo.JunShisan = base51
 
             Dim base52 As Decimal = GetGokeiKamokuZandakaKingaku(userContext, yosoData, gokeiZandakaDataToki, "Fusai", targetField)
-            bunsekiInfo.Fusai = GetNenKanzanKingaku(base52)
+            bunsekiInfo.Fusai = base52
 
             Dim base61 As Decimal = GetKamokuZandakaKingaku(userContext, yosoData, zandakaDataToki, "RangeUrikakekin", targetField)
             bunsekiInfo.Urikakekin = base61
