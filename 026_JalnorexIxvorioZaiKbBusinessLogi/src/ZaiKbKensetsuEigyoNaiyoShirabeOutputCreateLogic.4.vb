@@ -102,19 +102,21 @@ Partial Public Class ZaiKbKensetsuEigyoNaiyoShirabeOutputCreateLogic
         '合計科目データがある場合
         If Not gokeiKamokuData Is Nothing Then
             ' Only the first total account in gokeiKamokuData is used. If that list is empty,
-            ' or no balance row has a matching GokeiNaibuID, the index (0) throws instead of
-            ' producing an empty row.
+            ' the index (0) throws; if no balance row has a matching GokeiNaibuID, the row is
+            ' added with only GokeiNaibuID set.
             Dim dr As CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow() = _
                     CType(gokeiKamokuZandkaData.C_ZaiGokeiKamokuZandaka.Select(String.Format("GokeiNaibuID = {0}", gokeiKamokuData.M_ZaiGokeiKamoku(0).GokeiNaibuID)), CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow())
             ' Values are copied from the first matching row, not summed, and unlike the
             ' account summary no sign is applied.
-            drAdd.KishuZandaka = dr(0).KishuZandaka
-            For col = 1 To 13
-                drAdd.Item("HasseiGaku" & col.ToString & "KessanNashi") = dr(0).Item("HasseiGaku" & col.ToString & "KessanNashi")
-                drAdd.Item("Zandaka" & col.ToString & "KessanNashi") = dr(0).Item("Zandaka" & col.ToString & "KessanNashi")
-                drAdd.Item("HasseiGaku" & col.ToString) = dr(0).Item("HasseiGaku" & col.ToString)
-                drAdd.Item("Zandaka" & col.ToString) = dr(0).Item("Zandaka" & col.ToString)
-            Next
+            If 0 < dr.Length Then
+                drAdd.KishuZandaka = dr(0).KishuZandaka
+                For col = 1 To 13
+                    drAdd.Item("HasseiGaku" & col.ToString & "KessanNashi") = dr(0).Item("HasseiGaku" & col.ToString & "KessanNashi")
+                    drAdd.Item("Zandaka" & col.ToString & "KessanNashi") = dr(0).Item("Zandaka" & col.ToString & "KessanNashi")
+                    drAdd.Item("HasseiGaku" & col.ToString) = dr(0).Item("HasseiGaku" & col.ToString)
+                    drAdd.Item("Zandaka" & col.ToString) = dr(0).Item("Zandaka" & col.ToString)
+                Next
+            End If
         End If
         addGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandaka.AddC_ZaiGokeiKamokuZandakaRow(drAdd)
     End Sub
