@@ -241,8 +241,8 @@ Public Class ZaiFwDataConvertLogic
                             {"ZaiFwConvertToVerR07_1ByTopMenu.sql"}, _
                             String.Empty, _
                             userContext.User.UserID, _
-                            Nothing, _
-                            Nothing, _
+                            con, _
+                            trans, _
                             0)
     End Function
 
@@ -265,8 +265,8 @@ Public Class ZaiFwDataConvertLogic
                             {"ZaiFwConvertToVerR08_0ByTopMenu.sql"}, _
                             String.Empty, _
                             userContext.User.UserID, _
-                            Nothing, _
-                            Nothing, _
+                            con, _
+                            trans, _
                             0)
     End Function
 
