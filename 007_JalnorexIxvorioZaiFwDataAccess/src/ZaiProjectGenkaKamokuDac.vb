@@ -186,7 +186,7 @@ Public Class ZaiProjectGenkaKamokuDac
             ' Only SqlException is caught here. It is rolled back and rethrown as a general
             ' Exception with the SqlException as inner. Other exceptions pass through unchanged,
             ' and disposing the uncommitted transaction in Finally rolls it back.
-            If (bIsConTrans) Then
+            If (bIsConTrans) AndAlso (bTrans IsNot Nothing) Then
                 bTrans.Rollback()
             End If
             Throw New Exception("プロジェクト原価一覧科目の更新処理でエラーが発生しました。", ex)

@@ -180,7 +180,7 @@ Public Class ZaiProjectGenkaKamokuGenponDac
             ' Only SqlException is rolled back here and rethrown wrapped, with the SqlException as
             ' inner. Other exceptions pass through, and disposing the uncommitted transaction in
             ' Finally rolls it back.
-            If (bIsConTrans) Then
+            If (bIsConTrans) AndAlso (bTrans IsNot Nothing) Then
                 bTrans.Rollback()
             End If
             Throw New Exception("プロジェクト原価一覧科目の更新処理でエラーが発生しました。", ex)
