@@ -1071,6 +1071,7 @@ Public Class CZaiKamokuOutputMeisaiData
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
             Dim ds As CZaiKamokuOutputMeisaiData = New CZaiKamokuOutputMeisaiData()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             any1.MinOccurs = New Decimal(0)
             ' Decimal.MaxValue stands for an unbounded MaxOccurs.
             any1.MaxOccurs = Decimal.MaxValue

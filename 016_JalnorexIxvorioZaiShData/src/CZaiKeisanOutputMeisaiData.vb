@@ -1097,6 +1097,7 @@ Public Class CZaiKeisanOutputMeisaiData
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
             Dim ds As CZaiKeisanOutputMeisaiData = New CZaiKeisanOutputMeisaiData()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             ' MinOccurs 0 with an unbounded MaxOccurs allows any number of leading elements,
             ' including none. Lax processing validates only those for which a schema is known.
             any1.MinOccurs = New Decimal(0)

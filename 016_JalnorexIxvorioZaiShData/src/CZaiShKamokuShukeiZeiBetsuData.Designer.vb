@@ -691,6 +691,7 @@ Public Class CZaiShKamokuShukeiZeiBetsuData
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
             Dim ds As CZaiShKamokuShukeiZeiBetsuData = New CZaiShKamokuShukeiZeiBetsuData()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             any1.MinOccurs = New Decimal(0)
             any1.MaxOccurs = Decimal.MaxValue
             any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax

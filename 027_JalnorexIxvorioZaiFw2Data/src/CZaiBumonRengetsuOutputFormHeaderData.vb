@@ -1477,6 +1477,7 @@ Public Class CZaiBumonRengetsuOutputFormHeaderData
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
             Dim ds As CZaiBumonRengetsuOutputFormHeaderData = New CZaiBumonRengetsuOutputFormHeaderData()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             ' Zero to unbounded leading elements, validated only where a schema for them is known.
             any1.MinOccurs = New Decimal(0)
             any1.MaxOccurs = Decimal.MaxValue

@@ -907,6 +907,7 @@ Public Class CZaiBumonYosanKanriFormOutputHeaderData
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
             Dim ds As CZaiBumonYosanKanriFormOutputHeaderData = New CZaiBumonYosanKanriFormOutputHeaderData()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             ' MinOccurs 0 with MaxOccurs Decimal.MaxValue makes the first wildcard optional
             ' and unbounded. Lax validates content only where a schema for it is known.
             any1.MinOccurs = New Decimal(0)

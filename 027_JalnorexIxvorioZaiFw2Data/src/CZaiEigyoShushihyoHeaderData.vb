@@ -1494,6 +1494,7 @@ Public Class CZaiEigyoShushihyoHeaderData
             ' below.
             Dim ds As CZaiEigyoShushihyoHeaderData = New CZaiEigyoShushihyoHeaderData()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             ' MinOccurs 0 lets the leading wildcard be absent.
             any1.MinOccurs = New Decimal(0)
             ' Decimal.MaxValue is how System.Xml.Schema expresses an unbounded MaxOccurs.

@@ -1229,6 +1229,7 @@ Public Class CZaiInyoShiwakeDataKusKakuchoData
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
             Dim ds As CZaiInyoShiwakeDataKusKakuchoData = New CZaiInyoShiwakeDataKusKakuchoData()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             ' Decimal.MaxValue is how XmlSchemaAny expresses an unbounded maximum, so the first
             ' wildcard takes zero or more elements.
             any1.MinOccurs = New Decimal(0)

@@ -1167,6 +1167,7 @@ Public Class CZaiRengetsuSonnekihyoHeaderData
             Dim sequence As System.Xml.Schema.XmlSchemaSequence = New System.Xml.Schema.XmlSchemaSequence()
             Dim ds As CZaiRengetsuSonnekihyoHeaderData = New CZaiRengetsuSonnekihyoHeaderData()
             Dim any1 As System.Xml.Schema.XmlSchemaAny = New System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             any1.MinOccurs = New Decimal(0)
             any1.MaxOccurs = Decimal.MaxValue
             any1.ProcessContents = System.Xml.Schema.XmlSchemaContentProcessing.Lax

@@ -878,6 +878,7 @@ Public Class CZaiShisanFusaiShirabeHeaderData
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
             Dim ds As CZaiShisanFusaiShirabeHeaderData = New CZaiShisanFusaiShirabeHeaderData()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             ' MinOccurs 0 and MaxOccurs Decimal.MaxValue allow any number of schema elements,
             ' including none, before the diffgram element.
             any1.MinOccurs = New Decimal(0)

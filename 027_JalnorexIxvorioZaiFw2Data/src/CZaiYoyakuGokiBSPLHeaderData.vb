@@ -1093,6 +1093,7 @@ Partial Public Class CZaiYoyakuGokiBSPLHeaderData
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
             Dim ds As CZaiYoyakuGokiBSPLHeaderData = New CZaiYoyakuGokiBSPLHeaderData
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             ' The first wildcard takes any number of elements, zero included, with lax validation.
             ' An empty table still validates.
             any1.MinOccurs = New Decimal(0)

@@ -762,8 +762,9 @@ Partial Class CZaiInyoKamokuListKusKakuchoData
             ' A fresh DataSet is built on every call, only for its namespace and schema.
             Dim ds As CZaiInyoKamokuListKusKakuchoData = New CZaiInyoKamokuListKusKakuchoData()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
-            ' The first wildcard allows zero or more elements from any namespace and validates
-            ' them laxly.
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            ' The first wildcard allows zero or more elements from the XML Schema namespace and
+            ' validates them laxly.
             any1.MinOccurs = New Decimal(0)
             any1.MaxOccurs = Decimal.MaxValue
             any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax

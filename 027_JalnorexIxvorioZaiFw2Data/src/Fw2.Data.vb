@@ -816,6 +816,7 @@ Partial Public Class CZaiMotochoHeaderData
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
             Dim ds As CZaiMotochoHeaderData = New CZaiMotochoHeaderData()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             ' MinOccurs 0 with MaxOccurs Decimal.MaxValue lets the first part hold any number of
             ' elements, including none.
             any1.MinOccurs = New Decimal(0)

@@ -1136,6 +1136,7 @@ Public Class CZaiSpHistoryDenpyoData
             Dim sequence As System.Xml.Schema.XmlSchemaSequence = New System.Xml.Schema.XmlSchemaSequence()
             Dim ds As CZaiSpHistoryDenpyoData = New CZaiSpHistoryDenpyoData()
             Dim any1 As System.Xml.Schema.XmlSchemaAny = New System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             ' MinOccurs 0 and MaxOccurs Decimal.MaxValue make this element optional and unbounded.
             ' Lax processing validates it only where a schema is known.
             any1.MinOccurs = New Decimal(0)

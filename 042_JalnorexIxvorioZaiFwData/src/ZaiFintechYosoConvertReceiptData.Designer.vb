@@ -623,6 +623,7 @@ Public Class ZaiFintechYosoConvertReceiptData
             Dim sequence As System.Xml.Schema.XmlSchemaSequence = New System.Xml.Schema.XmlSchemaSequence()
             Dim ds As ZaiFintechYosoConvertReceiptData = New ZaiFintechYosoConvertReceiptData()
             Dim any1 As System.Xml.Schema.XmlSchemaAny = New System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             any1.MinOccurs = New Decimal(0)
             any1.MaxOccurs = Decimal.MaxValue
             any1.ProcessContents = System.Xml.Schema.XmlSchemaContentProcessing.Lax

@@ -1137,6 +1137,7 @@ Public Class ZaiHistoryData
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
             Dim ds As ZaiHistoryData = New ZaiHistoryData()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             ' MinOccurs 0 with MaxOccurs Decimal.MaxValue permits any number of leading elements,
             ' including none, and Lax validates them only where a schema is known.
             any1.MinOccurs = New Decimal(0)

@@ -908,6 +908,7 @@ Public Class CZaiTaishakuSonekiSuiihyoData
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
             Dim ds As CZaiTaishakuSonekiSuiihyoData = New CZaiTaishakuSonekiSuiihyoData()
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             ' MinOccurs 0 with MaxOccurs Decimal.MaxValue allows zero to unbounded elements before
             ' the diffgram.
             any1.MinOccurs = New Decimal(0)
