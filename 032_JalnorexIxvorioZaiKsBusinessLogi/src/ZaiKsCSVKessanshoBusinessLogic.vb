@@ -536,6 +536,7 @@ Public Class ZaiKsCSVKessanshoBusinessLogic
                             ' 区分が見出の場合は内容が空白精度のみ
                             result.ErrorID = ZaiKsCSVKessanshoReaderResultData.ErrID.TitleContain
                             result.ErrorRowIndex = dataIndex + 1
+                            Exit While
                         End If
 
                         ' 勘定科目コードが存在するかチェック
@@ -603,10 +604,10 @@ Public Class ZaiKsCSVKessanshoBusinessLogic
             Next
 
             ' A record ends at the end of the first physical line that brings the field count
-            ' to exactly five. A line with fewer fields is continued by the next line. If the
+            ' to five or more. A line with fewer fields is continued by the next line. If the
             ' text runs out first, fewer than five fields are returned and the caller reports
             ' a format error.
-            If result.Count = 5 Then
+            If result.Count >= 5 Then
                 ' ヘッダー行以外で5個の情報があれば終了
                 Exit While
             End If
