@@ -54,6 +54,19 @@ Namespace BusinessLogic
         End Sub
 
         <Fact>
+        Public Sub LineWithATrailingEmptyFieldIsReadOnItsOwn()
+            ' A sheet saved with one more (empty) column: the C2 line ends in a sixth, empty field.
+            Dim path As String = WriteFile("BS", "サンプル商事", "貸借対照表")
+            File.WriteAllText(path, File.ReadAllText(path, Encoding.GetEncoding("shift_jis")).Replace("C2,2027-03-31,,,", "C2,2027-03-31,,,,"), Encoding.GetEncoding("shift_jis"))
+
+            Dim result As ZaiKsCSVKessanshoReaderResultData = New ZaiKsCSVKessanshoBusinessLogic().MakeCSVDataMergeAndCheck(Context(), New List(Of String) From {path})
+
+            Assert.Equal(ZaiKsCSVKessanshoReaderResultData.ErrID.NoneError, result.ErrorID)
+            Dim expected As String = String.Join(vbCrLf, {"A,BS,,,", "B,サンプル商事,,,", "C1,2026-04-01,,,", "C2,2027-03-31,,,", "貸借対照表,,,,"}) & vbCrLf
+            Assert.Equal(expected, result.ResultText)
+        End Sub
+
+        <Fact>
         Public Sub FileOfAnotherClientStopsTheMerge()
             Dim first As String = WriteFile("BS", "サンプル商事", "貸借対照表")
             Dim second As String = WriteFile("PL", "別の会社", "損益計算書")
