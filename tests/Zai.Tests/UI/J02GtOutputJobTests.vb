@@ -52,6 +52,21 @@ Public Class J02GtOutputJobTests
         Assert.Matches(New Regex("Kingaku\(\d+\): +121,000"), result.Text)
     End Sub
 
+    ''' <summary>02-51: CSV chosen and then プレビュー again: the one-page and several-page layouts can be chosen again.</summary>
+    <Fact>
+    Public Sub JournalDayBookLayoutsComeBackWhenCsvIsLeft()
+        Dim onePage As Boolean, pages As Boolean
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuGtShiwakeNikkichoOutput", Sub(screen)
+                                                  DirectCast(screen.Controls.Find("optCSV", True).Single(), RadioButton).Checked = True
+                                                  DirectCast(screen.Controls.Find("optPreview", True).Single(), RadioButton).Checked = True
+                                                  onePage = screen.Controls.Find("optSinglePage", True).Single().Enabled
+                                                  pages = screen.Controls.Find("optMultiPage", True).Single().Enabled
+                                              End Sub)
+        Assert.Empty(job.Errors)
+        Assert.True(onePage AndAlso pages)
+    End Sub
+
     ''' <summary>02-51 with April's cash vouchers, 支払手数料 20,000 paid from 現金 and 現金 5,000 from 売上高: 入金合計 5,000 and
     ''' 出金合計 20,000, the cash account's debit and credit sums.</summary>
     <Fact>
