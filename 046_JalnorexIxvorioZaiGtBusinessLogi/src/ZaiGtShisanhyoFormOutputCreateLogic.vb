@@ -496,14 +496,18 @@ Public Class ZaiGtShisanhyoFormOutputCreateLogic
             Dim kingakuTokiJunsonekiKashiChouseikin As Decimal
             gokeiKamokuZandakaDataRow = gokeiKamokuZandakaData.C_ZaiGokeiKamokuZandaka.Select(String.Format("GokeiNaibuID = {0}", naibuIDShotokuKingakuPL))
             If 0 < gokeiKamokuZandakaDataRow.Length Then
-                If kessanFlg Then                       '決算（処理月の決算仕訳のみ）
-                    kingakuTokiJunsonekiKariChouseikin = NullReplace.NDec(gokeiKamokuZandakaDataRow(0).Item(String.Format("KarikataHasseiGaku{0}", shoriTsuki)))
-                    kingakuTokiJunsonekiKashiChouseikin = NullReplace.NDec(gokeiKamokuZandakaDataRow(0).Item(String.Format("KashikataHasseiGaku{0}", shoriTsuki)))
+                kingakuTokiJunsonekiKariChouseikin = 0D
+                kingakuTokiJunsonekiKashiChouseikin = 0D
+                For t As Integer = shoriTsuki To tsukiToJunsoneki
+                    If kessanFlg Then                       '決算（処理月の決算仕訳のみ）
+                        kingakuTokiJunsonekiKariChouseikin = kingakuTokiJunsonekiKariChouseikin + NullReplace.NDec(gokeiKamokuZandakaDataRow(0).Item(String.Format("KarikataHasseiGaku{0}", t)))
+                        kingakuTokiJunsonekiKashiChouseikin = kingakuTokiJunsonekiKashiChouseikin + NullReplace.NDec(gokeiKamokuZandakaDataRow(0).Item(String.Format("KashikataHasseiGaku{0}", t)))
 
-                Else                                    '通常（期末日までの仕訳）
-                    kingakuTokiJunsonekiKariChouseikin = NullReplace.NDec(gokeiKamokuZandakaDataRow(0).Item(String.Format("KarikataHasseiGaku{0}KessanNashi", shoriTsuki)))
-                    kingakuTokiJunsonekiKashiChouseikin = NullReplace.NDec(gokeiKamokuZandakaDataRow(0).Item(String.Format("KashikataHasseiGaku{0}KessanNashi", shoriTsuki)))
-                End If
+                    Else                                    '通常（期末日までの仕訳）
+                        kingakuTokiJunsonekiKariChouseikin = kingakuTokiJunsonekiKariChouseikin + NullReplace.NDec(gokeiKamokuZandakaDataRow(0).Item(String.Format("KarikataHasseiGaku{0}KessanNashi", t)))
+                        kingakuTokiJunsonekiKashiChouseikin = kingakuTokiJunsonekiKashiChouseikin + NullReplace.NDec(gokeiKamokuZandakaDataRow(0).Item(String.Format("KashikataHasseiGaku{0}KessanNashi", t)))
+                    End If
+                Next
             End If
             ' Adds the ShotokuKingakuPL movement to the profit movement; the sum feeds the
             ' name-only line in GetchohyoOrderData.
