@@ -315,7 +315,7 @@ Partial Public Class ZaiGtMotochoLogic
                             End If
                             If Not karibaraiShohizeiKashiKingaku = 0 Then
                                 If rows2(0).IsMotoKashiKingakuNull Then
-                                    rows2(0).MotoKashiKingaku = karibaraiShohizeiKashiKingaku * -1
+                                    rows2(0).MotoKashiKingaku = karibaraiShohizeiKashiKingaku
                                 Else
                                     rows2(0).MotoKashiKingaku += karibaraiShohizeiKashiKingaku
                                 End If
@@ -351,14 +351,14 @@ Partial Public Class ZaiGtMotochoLogic
                         If 0 <> rows3.Length Then
                             If Not karibaraiShohizeiKariKingakuTemp = 0 Then
                                 If rows3(0).IsMotoKariKingakuNull Then
-                                    rows3(0).MotoKariKingaku = karibaraiShohizeiKariKingakuTemp * -1
+                                    rows3(0).MotoKariKingaku = karibaraiShohizeiKariKingakuTemp
                                 Else
                                     rows3(0).MotoKariKingaku += karibaraiShohizeiKariKingakuTemp
                                 End If
                             End If
                             If Not karibaraiShohizeiKashiKingakuTemp = 0 Then
                                 If rows3(0).IsMotoKashiKingakuNull Then
-                                    rows3(0).MotoKashiKingaku = karibaraiShohizeiKashiKingakuTemp * -1
+                                    rows3(0).MotoKashiKingaku = karibaraiShohizeiKashiKingakuTemp
                                 Else
                                     rows3(0).MotoKashiKingaku += karibaraiShohizeiKashiKingakuTemp
                                 End If
