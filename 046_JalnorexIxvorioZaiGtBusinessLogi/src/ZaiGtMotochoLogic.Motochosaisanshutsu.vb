@@ -1020,8 +1020,10 @@ Partial Public Class ZaiGtMotochoLogic
                     If (0 < tougetsuZandakaKingaku AndAlso tougetsuKubun.Equals("0")) OrElse _
                         (tougetsuZandakaKingaku < 0 AndAlso tougetsuKubun.Equals("1")) Then
                         tougetsuzandaka.C_ZaiMotochoResult(0).MotoKariKingaku = System.Math.Abs(tougetsuZandakaKingaku)
+                        tougetsuzandaka.C_ZaiMotochoResult(0).SetMotoKashiKingakuNull()
                     Else
                         tougetsuzandaka.C_ZaiMotochoResult(0).MotoKashiKingaku = System.Math.Abs(tougetsuZandakaKingaku)
+                        tougetsuzandaka.C_ZaiMotochoResult(0).SetMotoKariKingakuNull()
                     End If
                     tougetsuzandaka.C_ZaiMotochoResult(0).Zandaka = tougetsuZandakaKingaku
                     motoResultDataTemp.C_ZaiMotochoResult.ImportRow(tougetsuzandaka.C_ZaiMotochoResult(0))
