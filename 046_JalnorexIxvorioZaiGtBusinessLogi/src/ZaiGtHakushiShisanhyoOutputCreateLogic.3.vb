@@ -594,9 +594,9 @@ Partial Public Class ZaiGtHakushiShisanhyoOutputCreateLogic
         As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
 
         Dim targetRow As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
-        ' Assignment shares the row object. When no order line matches, the caller's own row
-        ' is returned.
-        targetRow = sourceRow
+        ' The impairment is added into a copy, so the shared balance row is not changed and a
+        ' later month does not add it again.
+        targetRow = CopyKamokuZandakaData(New CZaiKamokuZandakaData().C_ZaiKamokuZandaka.NewC_ZaiKamokuZandakaRow(), sourceRow)
 
         '出力スタイル.試算表減損損失区分が設定されている場合
         If outputStyleRow.ShisanhyoGensonSonshituKbn Then
