@@ -1032,8 +1032,7 @@ Public Class ZaiKbYoyakuGokiBSPLOutputCreateLogic
         ' kamokuZandakaDataRowC, and only when its code is the lowest seen so far; it is never
         ' added to the result. Non-zero rows are copied into the result and counted.
         For i As Integer = 0 To kamokuZandakaDataRowFil.Length - 1
-            mikanHantei = ChkKingaku(tsukisu, kamokuZandakaDataRowFil(i))
-            If kikbn = 1 Then mikanHantei = (SetKamokuKingakuData(kamokuZandakaDataRowFil(i), tsukisu, 1) = 0)
+            mikanHantei = If(kikbn = 1, SetKamokuKingakuData(kamokuZandakaDataRowFil(i), tsukisu, 1) = 0, ChkKingaku(tsukisu, kamokuZandakaDataRowFil(i)))
             If mikanHantei = True Then
                 If tmpKamokuCode.Equals(String.Empty) OrElse String.Compare(kamokuZandakaDataRowFil(i).KamokuCodeChar, tmpKamokuCode) < 0 Then
                     kamokuZandakaDataRowC = retKamokuZandakaData.C_ZaiKamokuZandaka.NewC_ZaiKamokuZandakaRow()
