@@ -329,12 +329,14 @@ Public Class ZaiFwKanjoKamokuLogic
         ' CurrentRows here.
         ZaiKanjoKamoku.M_ZaiKanjoKamoku.DefaultView.RowStateFilter = DataViewRowState.CurrentRows
 
-        ' AcceptChanges runs before UpdateInfo. The caller's rows are marked unchanged even if
-        ' UpdateInfo throws, so calling again with the same dataset sends nothing.
+        ' The return value is whatever UpdateInfo returns.
+        Dim Result As Integer = ZaiKanjoKamokuDac.UpdateInfo(dsUpdateZaiKanjoKamoku, Nothing, Nothing, 0, "")
+
+        ' AcceptChanges runs after UpdateInfo. If UpdateInfo throws, the caller's rows stay
+        ' modified, so calling again with the same dataset sends them again.
         ZaiKanjoKamoku.AcceptChanges()
 
-        ' The return value is whatever UpdateInfo returns.
-        Return ZaiKanjoKamokuDac.UpdateInfo(dsUpdateZaiKanjoKamoku, Nothing, Nothing, 0, "")
+        Return Result
 
     End Function
 
