@@ -87,14 +87,14 @@ Public Class ZaiFwMenuLogic
     ''' <returns>(工事・製調)分散制御設定データ</returns>
     Public Function SetBunsanControl(ByVal UserContext As UserContextData, ByVal isMultiUserEnable As Boolean) As ZaiFwSetBunsanControlData
         SetBunsanControl = New ZaiFwSetBunsanControlData
-        Dim DB As SqlConnection
-        Dim Tran As SqlTransaction
+        Dim DB As SqlConnection = Nothing
+        Dim Tran As SqlTransaction = Nothing
 
         Dim ZaiBunsanControlDac As New ZaiBunsanControlDac
-        DB = Connection.Create("Pap05DB")
-        DB.Open()
-        Tran = DB.BeginTransaction
         Try
+            DB = Connection.Create("Pap05DB")
+            DB.Open()
+            Tran = DB.BeginTransaction
             'ログインしていないユーザーのレコードを消す
             ZaiBunsanControlDac.DeleteNotLoginUser(UserContext.JimushoID, UserContext.Komonsaki.NaibuID, DB, Tran)
 
@@ -174,7 +174,9 @@ Public Class ZaiFwMenuLogic
         Catch ex As Exception
             ' The rollback also undoes the cleanup of users who are not logged in, so a
             ' failure leaves the table as it was before the call.
-            Tran.Rollback()
+            If Not Tran Is Nothing Then
+                Tran.Rollback()
+            End If
             Throw
         Finally
             ' Tran and DB are disposed on every path, including after a rethrown exception.
