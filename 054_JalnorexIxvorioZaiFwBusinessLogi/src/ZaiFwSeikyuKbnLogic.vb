@@ -210,7 +210,7 @@ Public Class ZaiFwSeikyuKbnLogic
     ''' </summary>
     Private Sub MakeSeikyuKbnData(ByVal userContext As UserContextData)
 
-        results = New Dictionary(Of DateTime, List(Of ZaiFwSeikyuKbnData))
+        Dim loaded As New Dictionary(Of DateTime, List(Of ZaiFwSeikyuKbnData))
 
         Dim dac As New DataAccess.ZaiSeikyuKbnInfoDac
 
@@ -255,7 +255,7 @@ Public Class ZaiFwSeikyuKbnLogic
             Next
 
             ' FromDate values are distinct here, so Add never meets a duplicate key.
-            results.Add(fromdate, newRow)
+            loaded.Add(fromdate, newRow)
         Next
 
         ' The period spans every row with ControlKbn "2" or "3", from the earliest FromDate to the
@@ -266,6 +266,8 @@ Public Class ZaiFwSeikyuKbnLogic
 
         _fromKeikasochi = keikasocihiji.Min(Function(x) x.FromDate)
         _toKeikasochi = keikasocihiji.Max(Function(x) x.ToDate)
+
+        results = loaded
 
     End Sub
 
