@@ -29,9 +29,12 @@ Public Class ZaiFwSystemInfoLogic
         '----
         Dim ZaiSystemInfoDS As ZaiSystemInfoData = ZaiSystemInfoDac.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID)
 
-        ' Row 0 is read without a check, so an empty result throws here.
-        ' GetShiwakeKingakuInputControlData falls back to defaults instead.
-        Return ZaiSystemInfoDS.M_ZaiSystemInfo(0).ChohyoFontOriginalKbn
+        ' With no data set or no row, Nothing is returned as the default value,
+        ' as GetShiwakeKingakuInputControlData also falls back to defaults.
+        If Not ZaiSystemInfoDS Is Nothing AndAlso ZaiSystemInfoDS.M_ZaiSystemInfo.Rows.Count <> 0 Then
+            Return ZaiSystemInfoDS.M_ZaiSystemInfo(0).ChohyoFontOriginalKbn
+        End If
+        Return Nothing
 
     End Function
 
