@@ -99,13 +99,14 @@ Public Class ZaiFwTekiyoKeyLogic
         Next
 
         ' The filter goes back to CurrentRows, and AcceptChanges marks every row Unchanged
-        ' before UpdateInfo runs. The caller's data no longer shows these rows as modified,
-        ' even if the update throws.
+        ' only after UpdateInfo succeeds. If the update throws, the caller's data still shows
+        ' these rows as modified.
         ZaiTekiyoKeyMeisaiDS.M_ZaiTekiyoKeyMeisai.DefaultView.RowStateFilter = DataViewRowState.CurrentRows
+        Dim result As Integer = ZaiTekiyoKeyMeisaiDac.UpdateInfo(ds)
         ZaiTekiyoKeyMeisaiDS.AcceptChanges()
 
         ' The Integer from UpdateInfo is returned unchanged.
-        Return ZaiTekiyoKeyMeisaiDac.UpdateInfo(ds)
+        Return result
 
     End Function
 #End Region
