@@ -282,7 +282,7 @@ Partial Public Class frmZaiKbKoteihiHiritsuGenponInput
 
         Try
             ' アクティブセルの行番号および列番号
-            row = dgdKoteihiHiritsuInfo.ActivePosition.Row
+            row = dgdKoteihiHiritsuInfo.ActivePosition.MRow
             col = dgdKoteihiHiritsuInfo.ActivePosition.Column
 
             '科目コードの時はなにもしない
