@@ -339,7 +339,7 @@ Public Class frmZaiKbKoteihiHiritsuInput
             Dim row As Integer
             Dim column As Integer
 
-            row = dgdKoteihiHiritsuInfo.ActivePosition.Row
+            row = dgdKoteihiHiritsuInfo.ActivePosition.MRow
             column = dgdKoteihiHiritsuInfo.ActivePosition.Column
 
             If (column = TokiColum) Then
