@@ -585,7 +585,7 @@ Public Class frmZaiKbShikinguriInput
             ' same cell types and formats. Row height is not part of the copy and is set
             ' separately.
             Me.shtShikinguriEntry.Copy( _
-                                New Range(0, 0, Me.shtShikinguriEntry.MaxColumns - 1, 1), _
+                                New Range(0, 0, Me.shtShikinguriEntry.MaxColumns - 1, 0), _
                                 New Position(0, idx), _
                                 DataTransferMode.ValueAttributesAndLayout)
             Me.shtShikinguriEntry.Rows(idx).Height = Me.shtShikinguriEntry.Rows(0).Height
