@@ -811,7 +811,7 @@ Public Class frmZaiHjRengetsuOutput
                         If (String.Compare(uclToHojoCode.Text, enableHojo.Text) < 0 Or _
                             String.Compare(enableHojo.Text, uclFromHojoCode.Text) < 0) Then
                             '範囲エラー
-                            UIUtil.ShowMessage(Me.UserContext, Zai_Err_AppointKamokuHanni, "", "", "", "", "", "")
+                            UIUtil.ShowMessage(Me.UserContext, Zai_Err_AppointHojoHanni, "", "", "", "", "", "")
 
                             enableHojo.SetError()
                             enableHojo.Focus()
