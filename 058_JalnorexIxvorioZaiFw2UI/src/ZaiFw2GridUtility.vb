@@ -19,7 +19,7 @@ Public Class ZaiFw2GridUtility
 
         '対象Gridチェック
         If targetGrid Is Nothing Then
-            Throw New ArgumentNullException("JalnorexMultiRowSheetEx が Null です。", "targetGrid")
+            Throw New ArgumentNullException("targetGrid", "JalnorexMultiRowSheetEx が Null です。")
         ElseIf setPosition.IsEmpty Then
             ' An empty position is rejected before any sizing. The top row is then capped at
             ' MaxMRows minus the rows now visible. For example, with 50 rows and 10 visible,
