@@ -197,8 +197,8 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
                 End If
 
                 ' Page numbers index the list from 1. For example, page 2 requires Count of at
-                ' least 3 and reads Item(1).
-                Dim verifyFlg As Boolean = Not bankDateOrder Is Nothing AndAlso bankDateOrder.Count > dataRow.ImagePageNo _
+                ' least 2 and reads Item(1).
+                Dim verifyFlg As Boolean = Not bankDateOrder Is Nothing AndAlso bankDateOrder.Count >= dataRow.ImagePageNo _
                      AndAlso bankDateOrder.Item(dataRow.ImagePageNo - 1)
 
                 Me.SetVerification(mRowIndex, dataRow, verifyFlg)
