@@ -212,7 +212,9 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
 
         ' The width is measured for maxLength + 1 "X" characters in the list font with a
         ' layout width of 100. For example, maxLength 3 measures "XXXX".
-        DropDownListFrom.Width = CInt(DropDownListbox.CreateGraphics.MeasureString(New String("X"c, maxLength + 1), DropDownListbox.Font, 100).Width)
+        Using g As Graphics = DropDownListbox.CreateGraphics()
+            DropDownListFrom.Width = CInt(g.MeasureString(New String("X"c, maxLength + 1), DropDownListbox.Font, 100).Width)
+        End Using
 
         DropDownListFrom.Height = DropDownListbox.ItemHeight * (DropDownListbox.Items.Count + 1)
         DropDownListFrom.Height = DropDownListbox.Height
@@ -227,7 +229,9 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
         DropDownListFrom.Visible = True
         DropDownListFrom.Location = New Point(xX, yY)
 
-        DropDownListFrom.Width = CInt(DropDownListbox.CreateGraphics.MeasureString(New String("X"c, maxLength + 1), DropDownListbox.Font, 100).Width)
+        Using g As Graphics = DropDownListbox.CreateGraphics()
+            DropDownListFrom.Width = CInt(g.MeasureString(New String("X"c, maxLength + 1), DropDownListbox.Font, 100).Width)
+        End Using
 
         Me.ParentForm.Activate()
     End Sub
