@@ -209,7 +209,11 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
         If kariBool = False AndAlso kashiBool = False Then
             If Not baseRow Is Nothing Then
                 If baseRow.IsZeigakuOverWrite OrElse (baseRow.IsZeigakuDenpyoOmit AndAlso (baseRow.KariInputKbn = "1" OrElse baseRow.KashiInputKbn = "1") AndAlso bShiireFlag = False) Then
-                    input.OverWriteShohizeigaku = baseRow.Shohizeigaku
+                    If baseRow.IsShohizeigakuNull Then
+                        input.OverWriteShohizeigaku = Nothing
+                    Else
+                        input.OverWriteShohizeigaku = baseRow.Shohizeigaku
+                    End If
                 Else
                     input.OverWriteShohizeigaku = Nothing
                 End If
