@@ -983,14 +983,17 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
             Me.frmProgress = Nothing
 
             'イベントの登録を解除
-            RemoveHandler Me.ParentForm.Activated, AddressOf ParentForm_Activated
-            '親画面のコントロールがサイズ変更された時の動作　
-            RemoveHandler Me.ParentForm.Move, AddressOf Parent_Move
-            ' These removals dereference ParentForm and Parent. If either is already Nothing, the
-            ' exception goes to the catch. The function-key handlers below then stay attached to
-            ' m_FunctionControl.
-            RemoveHandler Me.Parent.Move, AddressOf Parent_Move
-            RemoveHandler Me.Parent.SizeChanged, AddressOf Parent_Move
+            If Me.ParentForm IsNot Nothing Then
+                RemoveHandler Me.ParentForm.Activated, AddressOf ParentForm_Activated
+                '親画面のコントロールがサイズ変更された時の動作　
+                RemoveHandler Me.ParentForm.Move, AddressOf Parent_Move
+            End If
+            ' These removals are skipped when ParentForm or Parent is already Nothing, so the
+            ' function-key handlers below are still removed from m_FunctionControl.
+            If Me.Parent IsNot Nothing Then
+                RemoveHandler Me.Parent.Move, AddressOf Parent_Move
+                RemoveHandler Me.Parent.SizeChanged, AddressOf Parent_Move
+            End If
 
             ' The function-key handlers are removed only when a function control was attached. The
             ' reference is dropped either way.
