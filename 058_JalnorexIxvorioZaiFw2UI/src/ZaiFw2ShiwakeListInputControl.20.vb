@@ -256,7 +256,7 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
 			End If
 			' Each page's order flag is read from BankDateOrder at page number minus one.
 			' Without a list the flag is False.
-			Dim order = If(dateOrder IsNot Nothing AndAlso dateOrder.Count > row2.ImagePageNo, dateOrder(row2.ImagePageNo - 1), False)
+			Dim order = If(dateOrder IsNot Nothing AndAlso dateOrder.Count >= row2.ImagePageNo, dateOrder(row2.ImagePageNo - 1), False)
 			SetVerification(mRowIndex, row2, order)
 		Next
 	End Sub
@@ -287,11 +287,11 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
 					' starts from 0.
 					dgdShiwakeDenpyo.Item(mRowIndex, "Verification").Value = If(mRowIndex = 0, 0, NDec(dgdShiwakeDenpyo.Item(mRowIndex - 1, "Verification").Value)) + row.Kingaku * If(row.JiKarikashiKbn, 1, -1)
 				Else
-					beforeZandaka = GetDataRow(mRowIndex - 1)
+					beforeZandaka = If(mRowIndex = 0, Nothing, GetDataRow(mRowIndex - 1))
 					' When dateOrder is True, a row's balance is built from the previous row's
 					' amount with the sign reversed. For example, a previous deposit of 1,000
 					' (JiKarikashiKbn True) lowers this row's balance by 1,000.
-					dgdShiwakeDenpyo.Item(mRowIndex, "Verification").Value = If(mRowIndex = 0, 0, NDec(dgdShiwakeDenpyo.Item(mRowIndex - 1, "Verification").Value)) + beforeZandaka.Kingaku * If(beforeZandaka.JiKarikashiKbn, 1, -1) * -1
+					dgdShiwakeDenpyo.Item(mRowIndex, "Verification").Value = If(mRowIndex = 0, 0, NDec(dgdShiwakeDenpyo.Item(mRowIndex - 1, "Verification").Value) + beforeZandaka.Kingaku * If(beforeZandaka.JiKarikashiKbn, 1, -1) * -1)
 				End If
 
 
