@@ -200,7 +200,7 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
         Dim Flg As Boolean = False
 
         Dim row = Me.GetDataRow(-1)
-        Dim flgZeiritsu As Boolean = Me.IsEditableZeiritsu(row.DenpyoDate)
+        Dim flgZeiritsu As Boolean = Me.IsEditableZeiritsu(If(row.DenpyoDate.Equals(Date.MinValue), yokkiToDate, row.DenpyoDate))
 
         If flgZeiritsu Then
 
