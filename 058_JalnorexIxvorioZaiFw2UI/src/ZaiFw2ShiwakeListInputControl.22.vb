@@ -79,12 +79,13 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
             Dim imageNo As Integer = 0
             For Each imagePath As String In imagePathList
                 imageNo += 1
-                Dim pageImage As Image = ZaiFwUIUtil.GetExifInfoReflectionImage(imagePath)
-                Using imageStream As New MemoryStream
-                    Dim saveFormat As ImageFormat = ImageFormat.Jpeg
-                    ' Every page is re-encoded as JPEG, whatever its source format.
-                    pageImage.Save(imageStream, saveFormat)
-                    imageDataList.Add(imageNo, imageStream.ToArray())
+                Using pageImage As Image = ZaiFwUIUtil.GetExifInfoReflectionImage(imagePath)
+                    Using imageStream As New MemoryStream
+                        Dim saveFormat As ImageFormat = ImageFormat.Jpeg
+                        ' Every page is re-encoded as JPEG, whatever its source format.
+                        pageImage.Save(imageStream, saveFormat)
+                        imageDataList.Add(imageNo, imageStream.ToArray())
+                    End Using
                 End Using
             Next
 
