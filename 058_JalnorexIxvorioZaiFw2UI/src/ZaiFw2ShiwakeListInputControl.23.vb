@@ -210,7 +210,7 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
 
         shiwakeRow.NKingaku = row.NKingaku
         shiwakeRow.NTekiyo = row.NTekiyo
-        shiwakeRow.NTokureiName = If(row.NTokureiName Is String.Empty, DBNull.Value, row.NTokureiName)
+        shiwakeRow.NTokureiName = If(String.Empty.Equals(row.NTokureiName), DBNull.Value, row.NTokureiName)
 
         ' The tax-omit flag comes from basic info for every row, not from the list row.
         shiwakeRow.IsZeigakuDenpyoOmit = BasicInfoData.M_ZaiBasicInfo(0).ZeinukiOmitZeiShiwakeKbn
