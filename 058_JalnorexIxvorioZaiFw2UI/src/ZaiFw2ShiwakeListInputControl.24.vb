@@ -75,6 +75,8 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
 
                 Dim shiwakeUseRow = ShiwakeData.C_ZaiShiwakeListInputControlUse(rowIndex)
                 If shiwakeUseRow.ImportFlg = False Then Continue For
+                If shiwakeUseRow.UniqueKey = befUniqueKey Then Continue For
+                befUniqueKey = shiwakeUseRow.UniqueKey
 
                 ' The entry is every row sharing the key, including rows whose ImportFlg is
                 ' False, so one flagged row brings in the whole entry, ordered by RowKey
@@ -270,6 +272,8 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
 
                 Dim shiwakeUseRow = ShiwakeData.C_ZaiShiwakeListInputControlUse(rowIndex)
                 If shiwakeUseRow.ImportFlg = False Then Continue For
+                If shiwakeUseRow.UniqueKey = befUniqueKey Then Continue For
+                befUniqueKey = shiwakeUseRow.UniqueKey
 
                 ' Here the entry's rows are ordered by GroupIndex1 and then GroupIndex2
                 ' instead of RowKey.
