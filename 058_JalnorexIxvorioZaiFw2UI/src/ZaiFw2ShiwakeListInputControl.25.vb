@@ -95,13 +95,13 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
                     'imageTypeに合わせてフィードバックした仕訳明細を探す
                     If analysisResult.ImageType Is Nothing OrElse analysisResult.ImageType = "0" Then
                     ElseIf analysisResult.ImageType = "4" Then '通帳の場合
-                        ' Where is deferred, so Count and each targetMeisai(0) run the filter
-                        ' again on the current values. Only the first match is corrected.
+                        ' The matches are listed once. Only the first match is corrected, and it
+                        ' is marked so that a later journal line cannot match it again.
                         Dim targetMeisai = analysisResult.PassBook.Details.Where(Function(x) Not x.IsFeedback AndAlso
                                                                                         Not x.IsDeleted AndAlso
                                                                                         x.BalanceOffset = 0 AndAlso
                                                                                         CommonFunction.ConvertJPYtoInt(x.DepositWithdrawal) = kvKeyValue.Value.Kingaku AndAlso
-                                                                                        Zai.Fw.UI.ZaiFwUIUtil.StandardJapanDateTimeParse(x.DetailDate) = kvKeyValue.Value.DenpyoDate)
+                                                                                        Zai.Fw.UI.ZaiFwUIUtil.StandardJapanDateTimeParse(x.DetailDate) = kvKeyValue.Value.DenpyoDate).ToList()
                         If targetMeisai.Count <> 0 Then
                             ' The journal key is recorded here, not the detail's own
                             ' DetailNumber. The pruning after the loop keeps details by
@@ -110,6 +110,7 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
                             ' before the DetailType check, so a detail of another type is kept
                             ' but never counted.
                             feedBackDetailNumber.Add(kvKeyValue.Key) 'Detail Numberを保持
+                            targetMeisai(0).IsFeedback = True
                             Select Case targetMeisai(0).DetailType
                                 Case "2", "3" '出金項目 or 振込の場合
                                     'フィードバックする仕訳明細情報をマッピングする
@@ -201,9 +202,10 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
                                                                                         AndAlso Not x.IsDeleted _
                                                                                         AndAlso x.BalanceOffset = 0 _
                                                                                         AndAlso CommonFunction.ConvertJPYtoInt(x.UsageAmount) = kvKeyValue.Value.Kingaku _
-                                                                                        AndAlso Zai.Fw.UI.ZaiFwUIUtil.StandardJapanDateTimeParse(x.ItemDate) = kvKeyValue.Value.DenpyoDate)
+                                                                                        AndAlso Zai.Fw.UI.ZaiFwUIUtil.StandardJapanDateTimeParse(x.ItemDate) = kvKeyValue.Value.DenpyoDate).ToList()
                         If targetMeisai.Count <> 0 Then
                             feedBackDetailNumber.Add(kvKeyValue.Key) 'Detail Numberを保持
+                            targetMeisai(0).IsFeedback = True
                             'フィードバックする仕訳明細情報をマッピングする
                             Dim targetMeisaiDate = kvKeyValue.Value.DenpyoDate.ToString("yyyyMMdd")
                             If Not targetMeisai(0).ItemDate.Equals(targetMeisaiDate) Then
@@ -283,6 +285,7 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
                         Next
                         If targetMeisai IsNot Nothing Then
                             feedBackDetailNumber.Add(kvKeyValue.Key) 'Detail Numberを保持
+                            targetMeisai.IsFeedback = True
                             Select Case targetMeisai.DetailType
                                 Case "2", "3" '出金項目 or 振込の場合
                                     'フィードバックする仕訳明細情報をマッピングする
@@ -368,7 +371,9 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
                         If feedBackInvoice.Amounts.Count = 0 Then '複数明細の場合は合計金額で検証するため仕訳情報は後続の処理でセットする (#10814)
                             Dim denpyoDate As String = shiwakeDenpyoDate.ToString("yyyyMMdd") '伝票日付
                             If feedBackInvoice.ReceiptDate Is Nothing OrElse feedBackInvoice.ReceiptDate.Value Is Nothing OrElse Not feedBackInvoice.ReceiptDate.Value.Equals(denpyoDate) Then
-                                feedBackInvoice.ReceiptDate.Value = denpyoDate
+                                If feedBackInvoice.ReceiptDate IsNot Nothing Then
+                                    feedBackInvoice.ReceiptDate.Value = denpyoDate
+                                End If
                                 '解析結果に明細が無い場合は解析結果(仕訳情報)と異なった時点で訂正とする
                                 If isAnalyzeError = False Then
                                     isAnalyzeError = True
