@@ -165,7 +165,7 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
 
                 Else
 
-                    If feedBackShiwake.Values.FirstOrDefault(Function(a) a.MappingKey.Equals(uniqueKey)) Is Nothing Then
+                    If feedBackShiwake.Values.FirstOrDefault(Function(a) a.MappingKey.Equals(uniqueKey)) IsNot Nothing Then
                         IsMapping = True
                     End If
                     If IsMapping Then
@@ -311,7 +311,7 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
                 newAiteMappingRow.Payment = row.Paymant
                 ' This links the counterpart rule to the self rule chosen above.
                 newAiteMappingRow.Renban = row.MappingJiRenban
-                newAiteMappingRow.AiteRenban = (From value In SharedImportMapping.M_ZaiSharedImportMapping.Where(Function(x) x.JimushoID = UserContext.JimushoID AndAlso x.NaibuID = UserContext.Komonsaki.NaibuID AndAlso x.ServiceType = SharedImportServiceType.Value AndAlso x.KamokuType = "1" AndAlso x.DataClass = newAiteMappingRow.DataClass AndAlso x.Payment = newAiteMappingRow.Payment) Select value.Renban).DefaultIfEmpty(0).Max + 1 '連番
+                newAiteMappingRow.AiteRenban = (From value In SharedImportMapping.M_ZaiSharedImportMapping.Where(Function(x) x.JimushoID = UserContext.JimushoID AndAlso x.NaibuID = UserContext.Komonsaki.NaibuID AndAlso x.ServiceType = SharedImportServiceType.Value AndAlso x.KamokuType = "1" AndAlso x.DataClass = newAiteMappingRow.DataClass AndAlso x.Payment = newAiteMappingRow.Payment) Select value.AiteRenban).DefaultIfEmpty(0).Max + 1 '連番
                 newAiteMappingRow.PreferenceOrder = (From value In SharedImportMapping.M_ZaiSharedImportMapping.Where(Function(x) x.JimushoID = UserContext.JimushoID AndAlso x.NaibuID = UserContext.Komonsaki.NaibuID AndAlso x.ServiceType = SharedImportServiceType.Value AndAlso x.KamokuType = "1" AndAlso x.DataClass = newAiteMappingRow.DataClass AndAlso x.Payment = newAiteMappingRow.Payment) Select value.PreferenceOrder).DefaultIfEmpty(0).Max + 1
                 newAiteMappingRow.IsAutoRegist = True
                 newAiteMappingRow.SetTradeNameNull()
