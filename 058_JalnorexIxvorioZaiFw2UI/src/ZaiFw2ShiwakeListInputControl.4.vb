@@ -151,7 +151,7 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
                                 End If
                             Case Else
                                 If DropDownListbox.SelectedItem IsNot Nothing Then
-                                    dgdShiwakeDenpyo.ActiveCell.Value = DropDownListbox.SelectedItem.ToString.Split(":"c)(0)
+                                    dgdShiwakeDenpyo.ActiveCell.Value = DropDownListbox.SelectedItem.ToString.Split(":"c)(0).Trim
                                 End If
                         End Select
 
