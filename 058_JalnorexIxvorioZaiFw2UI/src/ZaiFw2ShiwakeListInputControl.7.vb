@@ -474,7 +474,8 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
 
                     Else
                         '請求区分表示によるキーワード検索
-                        seikyuData = seikyuKbnList.Values.FirstOrDefault(Function(rw) rw.HyojiName.StartsWith(dgdShiwakeDenpyo.ActiveCell.Text))
+                        seikyuData = If(String.IsNullOrEmpty(dgdShiwakeDenpyo.ActiveCell.Text), Nothing,
+                                        seikyuKbnList.Values.FirstOrDefault(Function(rw) rw.HyojiName.StartsWith(dgdShiwakeDenpyo.ActiveCell.Text)))
 
                     End If
 
@@ -611,7 +612,8 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
                         seikyuData = GetSeikyuCodeData(NullReplace.NInt(dgdShiwakeDenpyo.ActiveCell.Text))
                     Else
                         '請求区分表示によるキーワード検索
-                        seikyuData = seikyuKbnList.Values.FirstOrDefault(Function(rw) rw.HyojiName.StartsWith(dgdShiwakeDenpyo.ActiveCell.Text))
+                        seikyuData = If(String.IsNullOrEmpty(dgdShiwakeDenpyo.ActiveCell.Text), Nothing,
+                                        seikyuKbnList.Values.FirstOrDefault(Function(rw) rw.HyojiName.StartsWith(dgdShiwakeDenpyo.ActiveCell.Text)))
 
                     End If
 
