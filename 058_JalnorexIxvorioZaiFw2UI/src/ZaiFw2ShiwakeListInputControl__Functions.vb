@@ -80,7 +80,7 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
           Return
         End If
         ' 最大化ボタンの場合は終了。
-        If m.WParam.ToInt64() = SC_MAXIMIZE Then
+        If (m.WParam.ToInt64() And &HFFF0L) = SC_MAXIMIZE Then
           ' Dropping the maximize command keeps the window at its current size.
           Return
         End If
