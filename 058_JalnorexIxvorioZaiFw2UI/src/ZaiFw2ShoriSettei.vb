@@ -151,7 +151,7 @@ Public Class ZaiFw2ShoriSettei
     Private Sub Init(ByVal sender As Object, ByVal e As System.EventArgs)
 
         If sender IsNot Nothing Then
-            RemoveHandler Me.ParentForm.Shown, AddressOf Init
+            RemoveHandler Me.ParentForm.Load, AddressOf Init
         End If
 
         Me.lblShoriSettei.Text = String.Empty
