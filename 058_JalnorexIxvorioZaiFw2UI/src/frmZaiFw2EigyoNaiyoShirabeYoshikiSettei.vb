@@ -177,6 +177,10 @@ Public Class frmZaiFw2EigyoNaiyoShirabeYoshikiSettei
 	''' <remarks></remarks>
 	Friend Sub GetData()
 
+		If rowOutputStyleData Is Nothing Then
+			Exit Sub
+		End If
+
 		'営業内容しらべ出力
 		If Me.chkKbEigyoShirabeOutputKbn.Checked = True Then
 			rowOutputStyleData.KbEigyoShirabeOutputKbn = True
