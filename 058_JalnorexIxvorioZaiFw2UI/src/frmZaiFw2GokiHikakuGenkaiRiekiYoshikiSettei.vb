@@ -174,10 +174,14 @@ Public Class frmZaiFw2GokiHikakuGenkaiRiekiYoshikiSettei
     End Function
 
     ''' <summary>
-    ''' This depends on PageAfterSelect having already picked rowOutputStyleData from the first
-    ''' row.
+    ''' This writes into the row PageAfterSelect picked as rowOutputStyleData from the first row;
+    ''' with no row picked, nothing is written.
     ''' </summary>
     Friend Sub GetData()
+
+        If rowOutputStyleData Is Nothing Then
+            Exit Sub
+        End If
 
         '五期比較限界利益推移表出力区分
         If Me.chkKb5kiGenkaiOutputKbn.Checked Then
