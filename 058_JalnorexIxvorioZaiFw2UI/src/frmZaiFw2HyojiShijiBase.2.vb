@@ -425,7 +425,7 @@ Partial Public Class frmZaiFw2HyojiShijiBase
         '部門借方貸方区分
         Dim BumonKariKashiKbnSelectStr As String = String.Format("KbnNameID = {0}", CInt(KbnNameID.BumonKariKashiKbn))
         '入力借方貸方区分
-        Dim InputKariKashiKbnSelectStr As String = String.Format("KbnNameID = {0}", CInt(KbnNameID.KazeiKariKashiKbn))
+        Dim InputKariKashiKbnSelectStr As String = String.Format("KbnNameID = {0}", CInt(KbnNameID.InputKariKashiKbn))
         '税率借方貸方区分
         Dim ZeiritsuKariKashiKbnSelectStr As String = String.Format("KbnNameID = {0}", CInt(KbnNameID.ZeiritsuKariKashiKbn))
         '課税借方貸方区分
