@@ -110,10 +110,14 @@ Public Class frmZaiFw2KeieiHyoshiYoshikiSettei
     ''' <remarks></remarks>
     Friend Sub GetData()
 
+        If rowOutputStyleData Is Nothing Then
+            Exit Sub
+        End If
+
         '資料出力する
         If chkKbHyoshiOutputKbn.Checked = True Then
-            ' Requires rowOutputStyleData to have been set by PageAfterSelect, which happens only
-            ' when a style row exists.
+            ' rowOutputStyleData is set by PageAfterSelect only when a style row exists; without
+            ' it nothing is written.
             rowOutputStyleData.KbHyoshiOutputKbn = True
         Else
             rowOutputStyleData.KbHyoshiOutputKbn = False
