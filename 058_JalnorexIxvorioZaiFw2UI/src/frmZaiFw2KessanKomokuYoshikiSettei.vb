@@ -170,11 +170,14 @@ Public Class frmZaiFw2KessanKomokuYoshikiSettei
     ''' </summary>
     ''' <remarks></remarks>
     Friend Sub GetData()
+        If rowOutputStyleData Is Nothing Then
+            Exit Sub
+        End If
         'データの収集
         rowOutputStyleData.KeieiShindanDaiBunnruiName = Me.txtKeieiShindanDaiBunnruiName.Text               '経営診断_大分類名
         rowOutputStyleData.KeieiShindanShoBunnruiName = Me.txtKeieiShindanShoBunnruiName.Text               '経営診断_小分類名
-        ' GetData writes into the row taken in PageAfterSelect, so that method must have run with
-        ' at least one row first.
+        ' GetData writes into the row taken in PageAfterSelect; with no row there, nothing is
+        ' written.
         If Me.optKeieiShindanKessanShiwakeKbn0.Checked Then                                                 '経営診断_決算仕訳区分
             rowOutputStyleData.KeieiShindanKessanShiwakeKbn = True
         Else
