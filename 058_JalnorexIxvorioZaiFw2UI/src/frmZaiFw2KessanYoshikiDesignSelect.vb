@@ -183,10 +183,10 @@ Public Class frmZaiFw2KessanYoshikiDesignSelect
                 string5 = cloudUtil.FileDownload(string5)
             End If
 
-            ' Image.FromFile keeps the file open as long as the image is alive. Images load in
+            ' Each image is copied and its file closed at once. Images load in
             ' order 0 to 5. An error stops at that image and shows a message, and the boxes after
             ' it keep the images from the form resources.
-            Dim imageKbn0 As Image = Image.FromFile(string0)
+            Dim imageKbn0 As Image = LoadImageCopy(string0)
             '画像の設定
             picKessanshoHyoshiDesignKbn0.Image = imageKbn0
             '選択可にする
@@ -194,27 +194,27 @@ Public Class frmZaiFw2KessanYoshikiDesignSelect
             '背景を元に戻す
             picKessanshoHyoshiDesignKbn0.BackColor = Color.FromArgb(CType(237, Byte), CType(242, Byte), CType(242, Byte))
 
-            Dim imageKbn1 As Image = Image.FromFile(string1)
+            Dim imageKbn1 As Image = LoadImageCopy(string1)
             picKessanshoHyoshiDesignKbn1.Image = imageKbn1
             picKessanshoHyoshiDesignKbn1.Enabled = True
             picKessanshoHyoshiDesignKbn1.BackColor = Color.FromArgb(CType(237, Byte), CType(242, Byte), CType(242, Byte))
 
-            Dim imageKbn2 As Image = Image.FromFile(string2)
+            Dim imageKbn2 As Image = LoadImageCopy(string2)
             picKessanshoHyoshiDesignKbn2.Image = imageKbn2
             picKessanshoHyoshiDesignKbn2.Enabled = True
             picKessanshoHyoshiDesignKbn2.BackColor = Color.FromArgb(CType(237, Byte), CType(242, Byte), CType(242, Byte))
 
-            Dim imageKbn3 As Image = Image.FromFile(string3)
+            Dim imageKbn3 As Image = LoadImageCopy(string3)
             picKessanshoHyoshiDesignKbn3.Image = imageKbn3
             picKessanshoHyoshiDesignKbn3.Enabled = True
             picKessanshoHyoshiDesignKbn3.BackColor = Color.FromArgb(CType(237, Byte), CType(242, Byte), CType(242, Byte))
 
-            Dim imageKbn4 As Image = Image.FromFile(string4)
+            Dim imageKbn4 As Image = LoadImageCopy(string4)
             picKessanshoHyoshiDesignKbn4.Image = imageKbn4
             picKessanshoHyoshiDesignKbn4.Enabled = True
             picKessanshoHyoshiDesignKbn4.BackColor = Color.FromArgb(CType(237, Byte), CType(242, Byte), CType(242, Byte))
 
-            Dim imageKbn5 As Image = Image.FromFile(string5)
+            Dim imageKbn5 As Image = LoadImageCopy(string5)
             picKessanshoHyoshiDesignKbn5.Image = imageKbn5
             picKessanshoHyoshiDesignKbn5.Enabled = True
             picKessanshoHyoshiDesignKbn5.BackColor = Color.FromArgb(CType(237, Byte), CType(242, Byte), CType(242, Byte))
@@ -227,6 +227,16 @@ Public Class frmZaiFw2KessanYoshikiDesignSelect
         Catch ex As Exception
             UIUtil.ShowErrorMessage("罫線パターンの画像表示処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
         End Try
+        Return returnValue
+    End Function
+
+    ''' <summary>
+    ''' ファイルから画像を読み込み、ファイルを閉じた複製を返す
+    ''' </summary>
+    Private Function LoadImageCopy(ByVal filePath As String) As Image
+        Using fileImage As Image = Image.FromFile(filePath)
+            Return New Bitmap(fileImage)
+        End Using
     End Function
 
     ''' <summary>
