@@ -521,7 +521,11 @@ Public Class frmZaiFw2KessanYoshikiSettei
             ' Image.FromFile keeps the file open for as long as the image exists.
             shohinNoImage = Image.FromFile(imgPath)
 
+            Dim oldImage As Image = picKessanshoHyoshiDesign.Image
             picKessanshoHyoshiDesign.Image = shohinNoImage
+            If oldImage IsNot Nothing Then
+                oldImage.Dispose()
+            End If
             picKessanshoHyoshiDesign.Enabled = True
             picKessanshoHyoshiDesign.BackColor = Color.FromArgb(237, 242, 242)
         Else
