@@ -182,11 +182,14 @@ Public Class frmZaiFw2NikiHikakuShisanhyoYoshikiSettei
     End Function
 
     ''' <summary>
-    ''' This needs rowOutputStyleData to be set by PageAfterSelect. Each value is decided only by
+    ''' Without rowOutputStyleData set by PageAfterSelect nothing is written. Each value is decided only by
     ''' whether option 0 is checked, so if neither option is checked the other branch's value is
     ''' stored.
     ''' </summary>
     Friend Sub GetData()
+        If rowOutputStyleData Is Nothing Then
+            Exit Sub
+        End If
         If optNikiHikakuShisanhyoKomonsakiNumberOutputKbn0.Checked Then
             rowOutputStyleData.NikiHikakuShisanhyoKomonsakiNumberOutputKbn = False      'いいえ
         Else
