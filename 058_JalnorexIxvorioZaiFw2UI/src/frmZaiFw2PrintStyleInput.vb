@@ -491,7 +491,9 @@ Public Class frmZaiFw2PrintStyleInput
             myTipInfo.CaptionForeColor = Color.Red
             myTipInfo.TextForeColor = Color.Red
             ' Keeps the current font family and sets only the size, 12, and bold.
-            myTipInfo.TextFont = New Font(myTipInfo.TextFont.Name, 12, FontStyle.Bold)
+            If Not (myTipInfo.TextFont.Bold AndAlso myTipInfo.TextFont.Size = 12) Then
+                myTipInfo.TextFont = New Font(myTipInfo.TextFont.Name, 12, FontStyle.Bold)
+            End If
             myTipInfo.Span = 20000
             ' The balloon is anchored to the control passed in by the caller.
             myballoonTip.Show(obj, myTipInfo)
