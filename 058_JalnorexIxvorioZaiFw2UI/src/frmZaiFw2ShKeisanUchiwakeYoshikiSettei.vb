@@ -110,6 +110,10 @@ Public Class frmZaiFw2ShKeisanUchiwakeYoshikiSettei
 
     Friend Sub GetData()
 
+        If outputStyleData.M_ZaiOutputStyle.Count = 0 Then
+            Exit Sub
+        End If
+
         ' Option 2 is the Else branch, so a state with no option checked is saved as "2". The two
         ' Boolean groups below likewise save True.
         If Me.optShUchiHojoMeisai0.Checked Then
