@@ -110,6 +110,9 @@ Public Class frmZaiFw2ShikinguriJikokinyu2YoshikiSettei
     ''' </summary>
     Friend Sub GetData()
         'データ受渡し
+        If rowOutputStyleData Is Nothing Then
+            Exit Sub
+        End If
         '資金繰りと自己金融力フォーマットNo.２作成区分の書き換え
         If chkKbShikinguri2OutputKbn.Checked = True Then
             rowOutputStyleData.KbShikinguri2OutputKbn = True
