@@ -129,8 +129,9 @@ Public Class frmZaiFw2ShohyoHozonchoYoshikiSettei
 
     Friend Sub GetData()
 
-        ' Writes into the first output-style row, so that table must hold at least one row when
-        ' the page is saved.
+        ' Writes into the first output-style row; with no row, as on the display side, nothing
+        ' is written.
+        If outputStyleData.M_ZaiOutputStyle.Count = 0 Then Exit Sub
         Dim zoso As Fw.Data.ZaiOutputStyleData.M_ZaiOutputStyleRow = outputStyleData.M_ZaiOutputStyle(0)
 
         '消費税額の下段出力設定
