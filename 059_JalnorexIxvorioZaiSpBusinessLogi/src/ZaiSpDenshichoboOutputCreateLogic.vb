@@ -116,7 +116,7 @@ Public Class ZaiSpDenshiChoboOutputCreateLogic
                     End If
                     ' beforeOpeDate is set only here, so the day window below is measured from
                     ' the serial's first operation.
-                    beforeRows = SetData(historyDenpyoOutputDs, row, beforeDelKbn)
+                    beforeRows = SetData(historyDenpyoOutputDs, row, False)
                     beforeSerialNum = row.SerialNumber
                     beforeOpeDate = row.OpeDate
                     beforeDelKbn = row.DeleteKbn
@@ -138,9 +138,7 @@ Public Class ZaiSpDenshiChoboOutputCreateLogic
                     Else
                         ' With no matching period, any operation later than the entry date
                         ' counts as after closing.
-                        If row.DenpyoDate < row.OpeDate Then
-                            isAfterKessan = True
-                        End If
+                        isAfterKessan = (row.DenpyoDate < row.OpeDate)
                     End If
 
                     '連番の初期化
