@@ -935,7 +935,7 @@ Public Class ZaiSpKaikeiDataChushutsuBusinessLogic
                 sb.Append(CsvSeparateString)
                 ' Each column's department name is looked up by its code. An unknown code gives an
                 ' empty name.
-                sb.Append(Me.GetBumonName(userContext, shosaiRow.BumonCode))
+                sb.Append(Me.GetOutputString(Me.GetBumonName(userContext, shosaiRow.BumonCode)))
             Next
             ' 行改行
             sb.Append(vbCrLf)
@@ -1767,7 +1767,7 @@ Public Class ZaiSpKaikeiDataChushutsuBusinessLogic
                 '補助科目コードは空文字を出力
                 sb.Append(GetOutputString(String.Empty))
                 sb.Append(CsvSeparateString)
-                sb.Append(kanjoKamokuRow.KariKashiKbn)
+                If kanjoKamokuRow IsNot Nothing Then sb.Append(kanjoKamokuRow.KariKashiKbn)
                 sb.Append(CsvSeparateString)
                 sb.Append(GetOutputString(tempBumonGokeiShukeiData.SeifuKbn))
                 sb.Append(CsvSeparateString)
