@@ -235,6 +235,7 @@ inputKbnCheck:
                             End If
                         Else
                             '条件を満たさないので次のループへ
+                            row.NIsCheck = False
                             GoTo nextLoopRow
                         End If
                     End If
