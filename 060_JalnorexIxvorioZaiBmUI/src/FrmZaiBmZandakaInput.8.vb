@@ -169,7 +169,7 @@ Partial Public Class frmZaiBmZandakaInput
                 ' filter expression. The comparison is a string comparison on KamokuCodeChar.
                 Dim columnSelect() As CZaiBumonZandakaData.C_ZaiBumonZandakaRow =
                     CType(cKamokuZandakaData.C_ZaiBumonZandaka.Select(String.Format("'{0}' <= KamokuCodeChar",
-                        Replace(cKamokuCode, "'", "''"), "KamokuCodeChar")),
+                        Replace(cKamokuCode, "'", "''")), "KamokuCodeChar"),
                         CZaiBumonZandakaData.C_ZaiBumonZandakaRow())
                 Dim columnCompare As CZaiBumonZandakaData.C_ZaiBumonZandakaRow
 
