@@ -234,6 +234,9 @@ Public Class frmZaiBmHaifuShukeiInput
             Me.UpdateDatabase(True)
         Catch ex As Exception
             UIUtil.ShowErrorMessage(String.Format("{0}を終了する時の処理でエラーが発生しました。", Me.Name), ex)
+            If isLoaded Then
+                e.Cancel = True
+            End If
         End Try
     End Sub
 
