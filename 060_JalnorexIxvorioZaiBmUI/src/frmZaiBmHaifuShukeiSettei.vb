@@ -516,7 +516,6 @@ Imports Jalnorex.Ixvorio.Zai.Bm.UI.ServiceGateway
                     ' Only a changed DataSet is saved. DialogResult is OK when something was
                     ' saved and Cancel when nothing was.
                     If ResultData.BumonHaifuShukeiData.HasChanges Then
-                        Me.DialogResult = DialogResult.OK
                         ' IsHaifu is set only for the Haifu kind. Otherwise it keeps the value
                         ' GetData returned.
                         If BumonType.Haifu.Equals(HaifuShukeiBumonkbn) Then
@@ -525,8 +524,11 @@ Imports Jalnorex.Ixvorio.Zai.Bm.UI.ServiceGateway
                         Dim gateway As ZaiBmHaifuShukeiSetteiBusinessLogicGW
                         gateway = New ZaiBmHaifuShukeiSetteiBusinessLogicGW()
                         ' Saving happens inside Closing. If SetData throws, the message is
-                        ' shown and closing is not cancelled.
+                        ' shown and closing is cancelled.
+                        e.Cancel = True
                         gateway.SetData(Me.UserContext, ResultData)
+                        e.Cancel = False
+                        Me.DialogResult = DialogResult.OK
                         gateway = Nothing
                     Else
                         Me.DialogResult = DialogResult.Cancel
