@@ -332,6 +332,7 @@ Public Class frmZaiBmHaifuritsuInput
             End If
         Catch ex As Exception
             UIUtil.ShowErrorMessage("Closing時処理でエラーが発生しました", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            e.Cancel = True
         End Try
     End Sub
 
@@ -1905,6 +1906,7 @@ Public Class frmZaiBmHaifuritsuInput
                         End If
 
                         .ActiveCell.Text = targetKamokuCode
+                        .Controller.ClearCellError(activePosition)
                         If Not String.Empty.Equals(targetKamokuCode) Then
 
                             errId = String.Empty
@@ -2349,7 +2351,10 @@ Public Class frmZaiBmHaifuritsuInput
                 If ColumnIndex.Details <= currentPosition.Column AndAlso Me.IsHaifuritsuGoukeiMoreThan100Percent(currentPosition.Row) Then
                     Me.FocusNextRow(e)
                 Else
-                    Dim haifusakiBumonCode As String = Me.shtBumonHaifuritsu.ColumnHeaders(currentPosition.Column + 1, 2).Caption
+                    Dim haifusakiBumonCode As String = String.Empty
+                    If currentPosition.Column < Me.shtBumonHaifuritsu.MaxColumns - 1 Then
+                        haifusakiBumonCode = Me.shtBumonHaifuritsu.ColumnHeaders(currentPosition.Column + 1, 2).Caption
+                    End If
                     If currentPosition.Column = Me.shtBumonHaifuritsu.MaxColumns - 1 OrElse haifusakiBumonCode.Equals(String.Empty) Then
                         Me.FocusNextRow(e)
                     Else
