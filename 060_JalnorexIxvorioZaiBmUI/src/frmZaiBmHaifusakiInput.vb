@@ -154,7 +154,7 @@ Public Class frmZaiBmHaifusakiInput
                         SetDataHaifuShukeiSheet()
 
                         '空行削除時は変更なし
-                        If haifusakiBumonNaibuID.Equals(String.Empty) = False Then
+                        If haifusakiBumonNaibuID IsNot Nothing AndAlso haifusakiBumonNaibuID.Equals(String.Empty) = False Then
                             '変更ありに
                             isUpdate = True
                         End If
@@ -169,6 +169,8 @@ Public Class frmZaiBmHaifusakiInput
             ' Redraw is turned back on whether or not the user confirmed.
             dgdBumonInfo.Redraw = True
         Catch ex As Exception
+            dgdBumonInfo.Redraw = True
+            isFuncKeyDown = False
             UIUtil.ShowErrorMessage("明細行の削除処理でエラーが発生しました。", ex)
         End Try
     End Sub
