@@ -154,7 +154,7 @@ Partial Public Class frmZaiBmInput
 
                     If isErrorBumonCode Then
                         isErrorBumonCode = False
-                        Me.shtBumonInfo.Controller.SetCellError(New GrapeCity.Win.ElTabelle.Position(1, pathActiveRow))
+                        Me.shtBumonInfo.Controller.SetCellError(New GrapeCity.Win.ElTabelle.Position(1, index))
                         If DialogResult.OK.Equals(Framework.UI.UIUtil.ShowMessage(Me.UserContext, errorMsgID)) Then
                             e.Cancel = True
                             Exit For
@@ -787,8 +787,8 @@ Partial Public Class frmZaiBmInput
 
             shtBumonInfo(SheetColumn.Level, rowCounter).Value = bumonData.NBumonLevel
             shtBumonInfo(SheetColumn.Code, rowCounter).Value = bumonData.NBumonCode
-            shtBumonInfo(SheetColumn.Name, rowCounter).Value = bumonData.NBumonName
-            shtBumonInfo(SheetColumn.Furigana, rowCounter).Value = bumonData.Furigana
+            shtBumonInfo(GetColumnIndexBumonName(rowCounter), rowCounter).Value = bumonData.NBumonName
+            shtBumonInfo(SheetColumn.Furigana, rowCounter).Value = bumonData.NFurigana
 
             Dim columnName As Integer = GetColumnIndexBumonName(rowCounter)
             ' Each filled row is made active before SetCellMerge, the same way ValueChanged calls
