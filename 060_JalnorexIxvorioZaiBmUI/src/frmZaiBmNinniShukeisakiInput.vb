@@ -93,6 +93,8 @@ Public Class frmZaiBmNinniShukeisakiInput
                 isFuncKeyDown = False
             End If
         Catch ex As Exception
+            Me.dgdBumonInfo.Redraw = True
+            isFuncKeyDown = False
             UIUtil.ShowErrorMessage("明細行の削除処理でエラーが発生しました。", ex)
         End Try
     End Sub
