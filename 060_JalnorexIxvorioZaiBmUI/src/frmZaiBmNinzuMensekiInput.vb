@@ -227,10 +227,12 @@ Public Class frmZaiBmNinzuMensekiInput
     Private Sub frmZaiBmNinzuMensekiInput_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Try
             ' 更新用SQLの実行
-            UpdateDataBase()
+            If isLoaded Then
+                UpdateDataBase()
+            End If
         Catch ex As Exception
             ' Cancelling keeps the form open when the save fails, so the entered values are not
-            ' lost. The form saves on every close, even after F9 has already saved.
+            ' lost. The form saves on every close once loading has finished, even after F9 has already saved.
             e.Cancel = True
             ' 予期しないエラーが発生した場合
             ShowErrorMessage("部門別人数・面積登録・訂正を終了する時の処理でエラーが発生しました。", ex)
