@@ -540,23 +540,24 @@ Imports GrapeCity.Win.ElTabelle.Editors
                     'メッセージこのデータは反映できません
                     UIUtil.ShowMessage(MyBase.UserContext, "Zai_Err_HanneiNoData")
                 Else
-                    ' DialogResult is set before the rows are collected. The caller reads
+                    ' DialogResult is set after the rows are collected. The caller reads
                     ' BumonKamokuYosanData, which is replaced here by the sheet rows,
                     ' including the ratio-adjusted amounts.
                     If DialogResult.Yes = UIUtil.ShowMessage(MyBase.UserContext, "Zai_Con_YosanInnyoInfo") Then
-                        '1
-                        MyBase.DialogResult = DialogResult.OK
                         '2
                         'データセットを追加する処理
-                        Me.m_CZaiBumonKamokuYosanData = New CZaiBumonKamokuYosanData
+                        Dim newData As CZaiBumonKamokuYosanData = New CZaiBumonKamokuYosanData
                         'データセットへ追加
                         For row = 0 To Me.shtBumonYosan.MaxRows - 1
                             ' A row with an unmatched account code raises in
                             ' SetShtBumonYosanToDataSet. The catch then shows the error and
                             ' CloseMe is not reached.
-                            m_CZaiBumonKamokuYosanData = SetShtBumonYosanToDataSet(row, m_CZaiBumonKamokuYosanData)
+                            newData = SetShtBumonYosanToDataSet(row, newData)
                         Next
+                        Me.m_CZaiBumonKamokuYosanData = newData
 
+                        '1
+                        MyBase.DialogResult = DialogResult.OK
                         Me.CloseMe()
                     End If
                 End If
@@ -794,6 +795,7 @@ Imports GrapeCity.Win.ElTabelle.Editors
             End With
 
         Catch ex As Exception
+            Me.shtBumonYosan.Redraw = True
             UIUtil.ShowErrorMessage("科目別増減率変更時の処理でエラーが発生しました", ex)
         Finally
             calcLogic = Nothing
