@@ -255,6 +255,9 @@ Partial Public Class frmZaiBmZandakaInput
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面終了中に例外が発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Error, False)
+            If Me.isModified Then
+                e.Cancel = True
+            End If
             ' 処理中フラグOFF
             Me.isExecuting = False
         End Try
