@@ -213,6 +213,7 @@ Partial Public Class frmZaiBmZandakaInput
             uclBumonCode.Focus()
         Catch ex As Exception
             UIUtil.ShowErrorMessage("確認ボタン押下時の処理で失敗しました。", ex)
+            isExecuting = False
         End Try
     End Sub
 
@@ -486,6 +487,7 @@ Partial Public Class frmZaiBmZandakaInput
             End If
 
             'データセットをシートに描画
+            row = cKamokuZandakaData.C_ZaiBumonZandaka(rowIndex)
             '決算月を含む連月シートにおいて
             'データの出力方法が決算年度向けと非決算年度向け 1 or 3 であれば
             If sheetDataPattern = 1 OrElse _
