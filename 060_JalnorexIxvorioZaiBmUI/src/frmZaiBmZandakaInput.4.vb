@@ -256,6 +256,8 @@ Partial Public Class frmZaiBmZandakaInput
             isExecuting = False
         Catch ex As Exception
             UIUtil.ShowErrorMessage("部門コードからフォーカスが離れた時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Error, False)
+            Me.shtBumonKamokuZandakaTsuki.Redraw = True
+            Me.shtBumonKamokuZandakaRengetsu.Redraw = True
             isExecuting = False
         End Try
     End Sub
