@@ -330,7 +330,8 @@ Partial Public Class frmZaiBmZandakaInput
             ElseIf sheetDrawPattern = 6 Then
                 '全ての月で編集可能
                 For nTaishouTsuki = 2 To KessanTsuki
-                    ' Pattern 6 only recolors; Lock and CanActivate are not touched here.
+                    ' Pattern 6 unlocks and recolors every month; CanActivate is not touched here.
+                    Me.shtBumonKamokuZandakaRengetsu.Columns(nTaishouTsuki).Lock = False
                     Me.shtBumonKamokuZandakaRengetsu.Columns(nTaishouTsuki).BackColor = Me.inputColor
 
                 Next
