@@ -407,6 +407,7 @@ Public Class ZaiMsHojoKamokuCopyLogic
                 ' Nothing. The check skips the rollback in that case.
                 sqlTrans.Rollback()
             End If
+            Throw
         Finally
             ' トランザクションの解放
             If sqlTrans IsNot Nothing Then sqlTrans.Dispose()
