@@ -81,7 +81,7 @@ Public Class ZaiMsHojoKamokuInyoLogic
         ' New rows are numbered after the highest HojoNaibuID left in the table. For example,
         ' existing 1, 3 and 7 give 8, then 9 for the next added row.
         For Each ZaiHojokmk As ZaiHojoKamokuData.M_ZaiHojoKamokuRow In copyHojoInfo.HojoKamokuDs.M_ZaiHojoKamoku
-            If MaxHojoNaibuID < ZaiHojokmk.HojoNaibuID Then
+            If ZaiHojokmk.RowState <> DataRowState.Deleted AndAlso MaxHojoNaibuID < ZaiHojokmk.HojoNaibuID Then
                 MaxHojoNaibuID = ZaiHojokmk.HojoNaibuID
             End If
         Next
@@ -110,7 +110,7 @@ Public Class ZaiMsHojoKamokuInyoLogic
                     ' overwritten instead of duplicated. Rows added in earlier iterations are
                     ' searched too, so two selected sub-accounts with one code yield one row.
                     For Each ZaiHojokmk As ZaiHojoKamokuData.M_ZaiHojoKamokuRow In copyHojoInfo.HojoKamokuDs.M_ZaiHojoKamoku
-                        If ZaiHojokmk.HojoCode = ZaiHojoKamokuDs.M_ZaiHojoKamoku(0).HojoCode Then
+                        If ZaiHojokmk.RowState <> DataRowState.Deleted AndAlso ZaiHojokmk.HojoCode = ZaiHojoKamokuDs.M_ZaiHojoKamoku(0).HojoCode Then
                             ZaiHojokmk.HojoName = .HojoName
                             ZaiHojokmk.HyojiName = .HyojiName
                             ZaiHojokmk.Furigana = .Furigana
