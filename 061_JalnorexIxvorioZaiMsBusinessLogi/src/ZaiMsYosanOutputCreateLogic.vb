@@ -215,12 +215,15 @@ l_Begin:
                     'Chk6
                     ZaiOutputSelectRow = allYearKamokuYosan.C_ZaiKamokuYosan.Select(strFilter3)
 
-                    ' The sign flip is written back into the allYearKamokuYosan row itself.
-                    ' SetYosanMeisaiData reads the flipped amounts from there, and any later
-                    ' row with the same KamokuNaibuID in this call also sees them flipped.
+                    ' The sign flip is written into a detached copy of the allYearKamokuYosan row.
+                    ' SetYosanMeisaiData reads the flipped amounts from the copy, and later
+                    ' rows with the same KamokuNaibuID in this call see the stored amounts.
                     If ZaiOutputSelectRow.Length >= 1 Then
                         If CType(filterRow(0), VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow).KamokuTotalSeifuKbn.Equals("M") Then
                             'Minus sign
+                            Dim minusRow As DataRow = allYearKamokuYosan.C_ZaiKamokuYosan.NewRow()
+                            minusRow.ItemArray = ZaiOutputSelectRow(0).ItemArray
+                            ZaiOutputSelectRow = New DataRow() {minusRow}
                             ZaiOutputSelectRow(0).Item("NenYosanGaku") = (NullReplace.NDec(ZaiOutputSelectRow(0).Item("NenYosanGaku"))) * -1
                             For v = 1 To 12 Step 1
                                 ZaiOutputSelectRow(0).Item("YosanGaku" & v.ToString) = _
@@ -287,6 +290,9 @@ l_Begin:
                                 Next
                             End If
                         Else
+                            If vChohyoOrderEx.V_ZaiChohyoOrderEx.Rows.IndexOf(filterRow(ZaiDataRowCnt)) <= ZaiLogicRecordCnt Then
+                                ZaiLogicRecordCnt = ZaiLogicRecordCnt - 1
+                            End If
                             vChohyoOrderEx.V_ZaiChohyoOrderEx.RemoveV_ZaiChohyoOrderExRow(CType(filterRow(ZaiDataRowCnt), VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow))
                             ZaiMsHankanKbn = True
                         End If
@@ -552,12 +558,17 @@ l_Begin:
                     End If
                 End If
 
-                ' Every row of the group except the first is removed, so later passes do not
-                ' build the same line again. filterRow(0) stays in the table. It is sorted by
-                ' KamokuCodeChar, so it is not always the row at the current index.
-                For u As Integer = 1 To filterRow.Length - 1
+                ' Every row of the group except the row at the current index is removed, so
+                ' later passes do not build the same line again. Only that row stays in the
+                ' table, and the index steps back for each removed row at or before it.
+                For u As Integer = 0 To filterRow.Length - 1
                     'Chk Current Sort
-                    vChohyoOrderEx.V_ZaiChohyoOrderEx.RemoveV_ZaiChohyoOrderExRow(CType(filterRow(u), VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow))
+                    If Not filterRow(u) Is vChohyoOrderExTime Then
+                        If vChohyoOrderEx.V_ZaiChohyoOrderEx.Rows.IndexOf(filterRow(u)) <= ZaiLogicRecordCnt Then
+                            ZaiLogicRecordCnt = ZaiLogicRecordCnt - 1
+                        End If
+                        vChohyoOrderEx.V_ZaiChohyoOrderEx.RemoveV_ZaiChohyoOrderExRow(CType(filterRow(u), VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow))
+                    End If
                 Next
             End If
 
