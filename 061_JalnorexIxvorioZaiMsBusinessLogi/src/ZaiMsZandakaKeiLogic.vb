@@ -255,9 +255,9 @@ Public Class ZaiMsZandakaKeiLogic
         Dim WhihStandardDs As CZaiBumonZandakaData
         wHasseiGaku = ZandakaNow - ZandakaBefore
         row.Item("HasseiGaku" & tsukisu) = wHasseiGaku
-        ' Both movement columns take the same difference of the regular balances. For example,
-        ' Zandaka4 of 900 and Zandaka3 of 650 give 250 in each.
-        row.Item(String.Format("HasseiGaku{0}KessanNashi", tsukisu)) = wHasseiGaku
+        ' Each movement column takes the difference of its own balances. For example,
+        ' Zandaka4 of 900 and Zandaka3 of 650 give HasseiGaku4 of 250.
+        row.Item(String.Format("HasseiGaku{0}KessanNashi", tsukisu)) = NDec(row.Item(String.Format("Zandaka{0}KessanNashi", tsukisu))) - If(tsukisu.Equals(Tsuki1), 0D, NDec(row.Item(String.Format("Zandaka{0}KessanNashi", tsukisu - 1))))
 
         '念のため計算処理を呼ぶ（手入力と同じ処理）
         WhihStandardDs = BumonHasseiToZandakaCalc(userContext, bumonZandaka, bumonNaibuID, kamokuNaibuID, tsukisu, Me.InputStyleRengetsu)
