@@ -1116,11 +1116,11 @@ Public Class ZaiMsZandakaTangetsuOutputCreateLogic
         ' 次行の下線区分が大きい場合、次行の値を設定する
         Dim j1 As Integer
         ' A line takes the underline kind of the next line when that one is larger. Only rows
-        ' 0 to Count-3 are compared with their successors, so with five rows only rows 0, 1
-        ' and 2 can change. A value moves back one row only, because each row is compared
+        ' 0 to Count-2 are compared with their successors, so with five rows only rows 0, 1,
+        ' 2 and 3 can change. A value moves back one row only, because each row is compared
         ' before its successor is raised.
         For j1 = 0 To zandakaTangetsuMeisaiDs.C_ZaiZandakaTangetsuMeisai.Count - 1
-            If j1 >= zandakaTangetsuMeisaiDs.C_ZaiZandakaTangetsuMeisai.Count - 2 Then
+            If j1 >= zandakaTangetsuMeisaiDs.C_ZaiZandakaTangetsuMeisai.Count - 1 Then
                 Exit For
             ElseIf zandakaTangetsuMeisaiDs.C_ZaiZandakaTangetsuMeisai.Item(j1).KasenKbn < zandakaTangetsuMeisaiDs.C_ZaiZandakaTangetsuMeisai.Item(j1 + 1).KasenKbn Then
                 zandakaTangetsuMeisaiDs.C_ZaiZandakaTangetsuMeisai.Item(j1).KasenKbn = zandakaTangetsuMeisaiDs.C_ZaiZandakaTangetsuMeisai.Item(j1 + 1).KasenKbn
