@@ -87,7 +87,7 @@ Public Class frmZaiPjCodeHenko
         Dim RowM As CmmZaiKomonsakiBumonInfoData.M_CmmZaiKomonsakiBumonInfoRow()
         Dim strWhere As String
         ' Rows whose KyotsuhiBumon is '5' are skipped, so their codes do not block the new code.
-        strWhere = String.Format("BumonCode='{0}' and KyotsuhiBumon<>'5'", txtProjectCodeAto.Text)
+        strWhere = String.Format("BumonCode='{0}' and KyotsuhiBumon<>'5'", txtProjectCodeAto.Text.Replace("'", "''"))
         RowM = CType(MyDataHolder.CmmZaiKomonsakiBumonInfoDs.M_CmmZaiKomonsakiBumonInfo.Select(strWhere), _
                                                     Jalnorex.Ixvorio.Zai.Fw.Data.CmmZaiKomonsakiBumonInfoData.M_CmmZaiKomonsakiBumonInfoRow())
         If 0 < RowM.Length Then
@@ -101,7 +101,7 @@ Public Class frmZaiPjCodeHenko
         '<<<プロジェクトなら重複チェック>>>
         Dim RowP As CZaiProjectBumonInfoData.C_ZaiProjectBumonInfoRow()
         ' No row is excluded here, so a code matching any row in this table is rejected.
-        strWhere = String.Format("BumonCode='{0}'", txtProjectCodeAto.Text)
+        strWhere = String.Format("BumonCode='{0}'", txtProjectCodeAto.Text.Replace("'", "''"))
         RowP = CType(MyDataHolder.CZaiProjectBumonInfoDs.C_ZaiProjectBumonInfo.Select(strWhere), _
                                                     Jalnorex.Ixvorio.Zai.Pj.Data.CZaiProjectBumonInfoData.C_ZaiProjectBumonInfoRow())
         If 0 < RowP.Length Then
