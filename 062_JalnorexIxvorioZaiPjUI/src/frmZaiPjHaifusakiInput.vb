@@ -311,6 +311,9 @@ Public Class frmZaiPjHaifusakiInput
 
                         Dim _text As String = dgdKansetsuhi.ActiveCell.Text
 
+                        ' 編集前の値を控えておく
+                        beforeRowCodeText = dgdKansetsuhi.Item(mRow, ListColKansetsuhi.ParentCode, 0).Text
+
                         If Me.guiBumonGuide.IsShowGuide() Then
                             ' ガイドを閉じ、入力値を反映させる
                             Dim ds As System.Data.DataSet = Me.guiBumonGuide.DeleteGuide()
@@ -328,8 +331,6 @@ Public Class frmZaiPjHaifusakiInput
                         End If
 
                         ' 入力されたマスタの存在チェック
-                        beforeRowCodeText = dgdKansetsuhi.Item(mRow, ListColKansetsuhi.ParentCode, 0).Text
-
                         If Not isDeleteRow AndAlso _
                         HasErrorOnRow(mRow, ListErrorCheck.Haifusaki) Then
                             ' The text typed before the guide replaced it is restored, and the
@@ -1206,7 +1207,7 @@ Public Class frmZaiPjHaifusakiInput
 
             Dim count As Integer = NullReplace.NInt(dt.Compute( _
                     String.Format("Count({0})", COL_JimushoID), _
-                    String.Format("{0}='{1}' AND {0}<>''", COL_BumonCode, bumonCode) _
+                    String.Format("{0}='{1}' AND {0}<>''", COL_BumonCode, Strings.EscapeQ(bumonCode, False)) _
                     ))
 
             If 1 < count Then
@@ -1419,10 +1420,14 @@ Public Class frmZaiPjHaifusakiInput
         updateData.ZaiKbnNameInfo = CType(haifusakiData.ZaiKbnNameInfo.Copy, ZaiKbnNameInfoData)
 
         changeTable = updateData.CmmZaiBumonInfo.M_CmmZaiKomonsakiBumonInfo.GetChanges(DataRowState.Added Or DataRowState.Modified Or DataRowState.Unchanged)
-        ' New rows get real IDs counting up from the highest BumonNaibuID among rows that are not
-        ' deleted. The negative temporary IDs never raise that maximum. With a highest ID of 12,
-        ' the first new row becomes 13 and the next 14.
+        ' New rows get real IDs counting up from the highest BumonNaibuID among current rows and
+        ' the rows of the last loaded or saved baseline. The negative temporary IDs never raise
+        ' that maximum. With a highest ID of 12, the first new row becomes 13 and the next 14.
         Dim bumonNaibuID As Integer = NullReplace.NInt(changeTable.Compute(String.Format("MAX({0}) + 1", COL_BumonNaibuID), ""))
+        Dim loadedNextID As Integer = NullReplace.NInt(bumonDataLoad.M_CmmZaiKomonsakiBumonInfo.Compute(String.Format("MAX({0}) + 1", COL_BumonNaibuID), ""))
+        If loadedNextID > bumonNaibuID Then
+            bumonNaibuID = loadedNextID
+        End If
         ' When no row has a positive ID, numbering starts at 1.
         bumonNaibuID = NullReplace.NInt(IIf(bumonNaibuID <= 0, 1, bumonNaibuID))
 
