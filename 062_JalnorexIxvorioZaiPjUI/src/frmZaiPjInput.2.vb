@@ -315,7 +315,7 @@ Partial Public Class frmZaiPjInput
                             msgResult = UIUtil.ShowMessage(UserContext, "Zai_Con_PreservationCheck", "", "", "", "", "", "")
                             If msgResult = Windows.Forms.DialogResult.Yes Then
                                 '対象の行を選択し、保存した後再度対象の行を選択する
-                                TemporaryBlockCode = NStr(PjBmInfoDv(shtProjectList.ActivePosition.Row)("BumonCode"))
+                                TemporaryBlockCode = NStr(PjBmInfoDv(shtProjectList.ActivePosition.Row)("BumonCode")).PadRight(3)
                                 ProjectToroku()
                                 shtProjectList.Focus()
                                 For lp = 0 To PjBmInfoDv.Count - 1
