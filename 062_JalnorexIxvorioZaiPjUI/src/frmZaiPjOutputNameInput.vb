@@ -82,8 +82,8 @@ Public Class frmZaiPjOutputNameInput
     ''' <remarks></remarks>
     Private Sub frmZaiPjOutputNameInput_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
 
-        ' If SaveData throws, the error is shown but e.Cancel stays False, so the form still
-        ' closes.
+        ' If SaveData throws, the error is shown and e.Cancel is set, so the form stays open
+        ' with the edits in place.
         Try
             '読み込み処理にてExceptionが発生した場合は以後の処理は行わない
             If IsLoadException = True Then Exit Sub
@@ -110,6 +110,7 @@ Public Class frmZaiPjOutputNameInput
                                     MessageBoxButtons.OK, _
                                     MessageBoxIcon.Error, _
                                     False)
+            e.Cancel = True
         End Try
 
     End Sub
