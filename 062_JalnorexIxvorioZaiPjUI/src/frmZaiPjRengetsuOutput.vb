@@ -278,7 +278,7 @@ Partial Public Class frmZaiPjRengetsuOutput
                     txtToProjectName.DBValue = DBNull.Value
 
                     ' Nextキーが押下された時、プロジェクトコード(至)へフォーカスをセットする
-                    Me.SelectNextControl(CType(Me.uclToProjectCode, Control), True, True, True, True)
+                    Me.uclToProjectCode.Focus()
                     Return
                 End If
             End If
