@@ -330,6 +330,7 @@ Partial Public Class frmZaiPjZandakaInput
             ' The work-in-progress row is read after MiseiKojiShisyutsukinCalc so the sheet shows
             ' its recalculated values.
             Dim wMisei As CZaiProjectGokeiZandakaData.C_ZaiProjectGokeiZandakaRow = cKamokuZandakaData.C_ZaiProjectGokeiZandaka(miseiKojiRow)
+            w = cKamokuZandakaData.C_ZaiProjectGokeiZandaka(row)
             If isRedraw Then
                 shtProjectKamokuZandakaRengetsu.Redraw = False
             End If
@@ -356,7 +357,7 @@ Partial Public Class frmZaiPjZandakaInput
                 Next
 
                 shtProjectKamokuZandakaRengetsu.SetDBValue(New Position(15, row), w.NHasseiGaku13, False, False, "オーバーフローが発生しました。")
-                shtProjectKamokuZandakaRengetsu.SetDBValue(New Position(15, miseiKojiRow), wMisei.HasseiGaku13, False, False, "オーバーフローが発生しました。")
+                shtProjectKamokuZandakaRengetsu.SetDBValue(New Position(15, miseiKojiRow), wMisei.NHasseiGaku13, False, False, "オーバーフローが発生しました。")
 
             ElseIf sheetDataPattern = 2 OrElse sheetDataPattern = 4 Then
 
