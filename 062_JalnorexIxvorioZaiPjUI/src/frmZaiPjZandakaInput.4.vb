@@ -143,6 +143,9 @@ Partial Public Class frmZaiPjZandakaInput
             ' The flag is cleared here too; otherwise every later Validated and KeyExit would
             ' return at the guard.
             UIUtil.ShowErrorMessage("プロジェクトコードからフォーカスが離れた時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            ' シートを表示
+            shtProjectKamokuZandakaTsuki.Redraw = True
+            shtProjectKamokuZandakaRengetsu.Redraw = True
             'エラー発生時にもフラグをクリアしておかないと次ポストを受け付けなくなるので
             isExecuting = False
         End Try
