@@ -300,7 +300,7 @@ Public Class ZaiGtHojoMotochoGokeiOutputEdit
 					report.Text("Page", rowHeaderData.Page)
                     report.Text("FromJigyoNendoNen", MyBase.ReplaceGannen(rowHeaderData.Nen))
 
-                    If FormA4.Equals(paperKbn) = True OrElse FormA4.Equals(paperKbn) = True Then
+                    If FormA4.Equals(paperKbn) = True OrElse FormB5.Equals(paperKbn) = True Then
                         '補助科目対応で、相手科目再設定処理で再設定される場合あり
                         'Case 0000257
                         report.Text("AiteKamoku", rowHeaderData.Keshikomi1)
