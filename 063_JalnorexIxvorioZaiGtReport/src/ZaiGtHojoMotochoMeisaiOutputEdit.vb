@@ -435,14 +435,14 @@ Public Class ZaiGtHojoMotochoMeisaiOutputEdit
                             AiteHojoName = False
                         End If
 
-                        If outputStyleRow.MotoBumonCodeKbn AndAlso Not hojoShiteRow.JiBumonCode.Equals("") AndAlso hojoShiteRow.JiBumonCode IsNot Nothing Then
+                        If outputStyleRow.MotoBumonCodeKbn AndAlso hojoShiteRow.JiBumonCode IsNot Nothing AndAlso Not hojoShiteRow.JiBumonCode.Equals("") Then
                             bumonCodeKbn = True
                         Else
                             bumonCodeKbn = False
                         End If
 
                         '相手部門コードの項目を求める
-                        If outputStyleRow.MotoBumonCodeKbn AndAlso Not hojoShiteRow.AiteBumonCode.Equals("") AndAlso hojoShiteRow.AiteBumonCode IsNot Nothing Then
+                        If outputStyleRow.MotoBumonCodeKbn AndAlso hojoShiteRow.AiteBumonCode IsNot Nothing AndAlso Not hojoShiteRow.AiteBumonCode.Equals("") Then
                             AiteBumonCodeKbn = True
                         Else
                             AiteBumonCodeKbn = False
@@ -655,9 +655,9 @@ Public Class ZaiGtHojoMotochoMeisaiOutputEdit
             Group By key = 0 Into g = Group
             Select New MaxLengthData With _
                 {
-                .Karikata = g.Max(Function(x) Math.Abs(x.KariKingaku)), _
-                .Kashikata = g.Max(Function(y) Math.Abs(y.KashiKingaku)), _
-                .Zandaka = g.Max(Function(z) Math.Abs(z.Zandaka)) _
+                .Karikata = g.Max(Function(x) If(x.IsKariKingakuNull, 0D, Math.Abs(x.KariKingaku))), _
+                .Kashikata = g.Max(Function(y) If(y.IsKashiKingakuNull, 0D, Math.Abs(y.KashiKingaku))), _
+                .Zandaka = g.Max(Function(z) If(z.IsZandakaNull, 0D, Math.Abs(z.Zandaka))) _
                 }).First
         ' The length is that of the plain Decimal text, with no separators. For example,
         ' 123456789012 gives 12, which selects "_S" on A4 with slip numbers.
