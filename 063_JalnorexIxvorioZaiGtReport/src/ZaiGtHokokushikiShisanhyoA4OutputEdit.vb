@@ -1047,13 +1047,13 @@ Public Class ZaiGtHokokushikiShisanhyoA4OutputEdit
         'ヘッダー行分
         headerRow = Convert.ToInt32(Jalnorex.Ixvorio.Framework.Library.Math.RoundDown((Me.PageHeader.Height / sub1.Sections("Detail").Height), 0))
         ' The sub-report header prints again when a second table starts on the same page. Its rows
-        ' therefore count when the income statement and the manufacturing cost report share a
-        ' page.
+        ' therefore count when the two balance sheet tables, or the income statement and the
+        ' manufacturing cost report, share a page.
         Dim repotHeaderLineCount As Integer = Convert.ToInt32(Jalnorex.Ixvorio.Framework.Library.Math.RoundDown((sub1.Sections("ReportHeader").Height / sub1.Sections("Detail").Height), 0))
         '改頁判定・貸借対照表
         If maxRow < (shisanhyoHakushiA4MeisaiRow1.Length + headerRow) Then
             isPage2InPage1 = False
-        ElseIf maxRow < (shisanhyoHakushiA4MeisaiRow1.Length + headerRow + shisanhyoHakushiA4MeisaiRow2.Length) Then
+        ElseIf maxRow < (shisanhyoHakushiA4MeisaiRow1.Length + headerRow + shisanhyoHakushiA4MeisaiRow2.Length + repotHeaderLineCount) Then
             isPage2InPage1 = False
         Else
             isPage2InPage1 = True
