@@ -1212,14 +1212,15 @@ Public Class ZaiGtHokokushikiShisanhyoOutputEdit
                 End If
             Else
                 ' Other groups: rows with OutputKbn 0, except the last, leave the table and
-                ' the breakdown becomes pending. uEndFlag1 and uEndFlag10 are not touched in
-                ' this branch.
+                ' the breakdown becomes pending. uEndFlag10 is not touched in this branch.
                 For j As Integer = 0 To tmpMeisaiRow1.Length - 2
                     If tmpMeisaiRow1(j).OutputKbn = 0 Then
                         shisanhyoHakushiMeisaiData1.C_ZaiShisanhyoHakushiMeisai.RemoveC_ZaiShisanhyoHakushiMeisaiRow(
                           tmpMeisaiRow1(j)
                         )
                         Select Case i
+                            Case 1
+                                uEndFlag1 = False
                             Case 2
                                 uEndFlag2 = False
                             Case 3
