@@ -713,6 +713,7 @@ Public Class ZaiGtHokokushikiShisanhyoOutputEditControl_exl
             ' spans A to R, and index 19 with 18 spans T to AK, which leaves S between the
             ' halves.
             xls.ColumnClear(0, 18)
+            xls.Cell("B" & Me.shisanhyoHakushiA4MeisaiRow1.Length + 6).Value = Me.shisanhyoHakushiA4HeaderRow.Fusen
         End If
 
         If Me.shisanhyoHakushiA4MeisaiRow2.Length = 0 Then
