@@ -161,6 +161,8 @@ Public Class ZaiGtKanjoshikiShisanhyoOutputEdit
 
   Private initialPageHeaderHight As Single
 
+  Private initialSubReportRX As Single
+
   Private pLgroupHeaderRow As Integer
 
   Private gyokanJidoMiddleSize As Boolean = False
@@ -843,6 +845,9 @@ Public Class ZaiGtKanjoshikiShisanhyoOutputEdit
   Private Sub ZaiGtKanjoshikiShisanhyoOutputEdit_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
     Me.IsKougoColorPrint = False
 
+    Me.initialPageHeaderHight = Me.PageHeader.Height
+    Me.initialSubReportRX = Me.SubReportR.Location.X
+
     Me.customInfo = CType(Me.OutputInfo.Customize, ZaiGtShisanhyoHakushiOutputResultData)
 
     Me.shisanhyoHakushiHeaderRow = Me.customInfo.ShisanhyoHakushiHeaderDs(Me.customInfo.HairetsuNumber).C_ZaiShisanhyoHakushiHeader(0)
@@ -1012,7 +1017,7 @@ Public Class ZaiGtKanjoshikiShisanhyoOutputEdit
 
     If 5 <= currentReportIndex Then
       ' Breakdown pages get the shorter header whose freed rows uchiwakePageHeaderRow counts.
-      Me.PageHeader.Height = Me.PageHeader.Height - UchiwakeShukushoSize
+      Me.PageHeader.Height = Me.initialPageHeaderHight - UchiwakeShukushoSize
     End If
 
     If gyokanJidoMiddleSize = True Then
@@ -1272,7 +1277,7 @@ Public Class ZaiGtKanjoshikiShisanhyoOutputEdit
 
       If outputFlg5 Then
 
-        Dim locationX As Single = Me.SubReportR.Location.X + 0.078F
+        Dim locationX As Single = Me.initialSubReportRX + 0.078F
         Me.SubReportR.Location = New System.Drawing.PointF(locationX, 0)
 
         outputUchiwakeFlg = True
