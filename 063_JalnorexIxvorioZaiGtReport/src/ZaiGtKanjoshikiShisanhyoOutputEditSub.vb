@@ -82,6 +82,9 @@ Public Class ZaiGtKanjoshikiShisanhyoOutputEditSub
     ''' </summary>
     Private gyokanJidoMiddleSize As Boolean = False
 
+    ''' <summary>GroupHeader1 height as laid out in the designer.</summary>
+    Private groupHeader1BaseHeight As Single
+
     ''' <summary>
     ''' コンストラクタ
     ''' </summary>
@@ -90,6 +93,8 @@ Public Class ZaiGtKanjoshikiShisanhyoOutputEditSub
 
         ' この呼び出しは、Windows フォーム デザイナで必要です。
         InitializeComponent()
+
+        groupHeader1BaseHeight = Me.GroupHeader1.Height
 
         '起票組織分類の指定
         Category = ZaiFwConst.Category.Kanjoshiki
@@ -271,6 +276,10 @@ Public Class ZaiGtKanjoshikiShisanhyoOutputEditSub
     Private Sub GroupHeader1_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupHeader1.Format
         Dim groupHeader1ForPage As Single
         Dim groupHeader1Soneki As Single
+
+        If gyokanJidoMiddleSize = True Then
+            SetSectionHeightAndArrangement(Me.GroupHeader1, groupHeader1BaseHeight)
+        End If
 
         ' Outside P/L tables, the middle spacing adds 0.09 to the header height. For example,
         ' 0.3597 + 0.09 = 0.4497.
