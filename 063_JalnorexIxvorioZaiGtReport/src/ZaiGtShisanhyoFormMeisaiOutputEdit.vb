@@ -176,7 +176,7 @@ Public Class ZaiGtShisanhyoFormMeisaiOutputEdit
                                     ' Page numbering restarts for each statement, so the
                                     ' second half shows (1).
                                     pageCnt = 1
-                                ElseIf cnt >= MaxRow60 AndAlso cnt < MaxRow120 Then
+                                ElseIf cnt >= MaxRow60 Then
                                     report.FormClose()
                                     'フラグの初期化
                                     reportOpen = True
