@@ -468,6 +468,11 @@ Public Class ZaiGtShiwakeNikkichoOutputEdit
                                     report.Text("TeisyutsuHizuke", String.Format("{0}{1,2}月分{2}", drHead.Nen, drHead.Tsuki, drHead.Tsukisu))
                                 End If
 
+                                '伝票表示の場合の表示切替
+                                report.Visible("lblDenNumber1_c3", Not mflgChoboDenpyou)
+                                report.Visible("lblDenNumber2_c3", mflgChoboDenpyou)
+                                report.Visible("lblIchirenNumber_c3", mflgChoboDenpyou)
+
                             Else
                                 rowCount += 1
                             End If
