@@ -437,9 +437,9 @@ Public Class ZaiGtSuitochoOutputEdit
                     If outputStyleRow.MotoBumonCodeKbn = True Then
                         ' BumonInfo means the row's own department code is printed. It also
                         ' gates the Tekiyo2 layout below.
-                        If rowMeisai.JiBumonCode.Equals("") Then
+                        If rowMeisai.JiBumonCode Is Nothing Then
                             BumonCodeWhere = ""
-                        ElseIf rowMeisai.JiBumonCode Is Nothing Then
+                        ElseIf rowMeisai.JiBumonCode.Equals("") Then
                             BumonCodeWhere = ""
                         Else
                             BumonCodeWhere = "BumonInfo"
@@ -451,9 +451,9 @@ Public Class ZaiGtSuitochoOutputEdit
                     If outputStyleRow.MotoBumonCodeKbn = True Then
                         ' With AiteBumonCode present the row uses column set 1 or 2, and
                         ' without it set 3 or 4.
-                        If rowMeisai.AiteBumonCode.Equals("") Then
+                        If rowMeisai.AiteBumonCode Is Nothing Then
                             BumonWhere = ""
-                        ElseIf rowMeisai.AiteBumonCode Is Nothing Then
+                        ElseIf rowMeisai.AiteBumonCode.Equals("") Then
                             BumonWhere = ""
                         Else
                             BumonWhere = "AiteBumon"
@@ -667,9 +667,9 @@ Public Class ZaiGtSuitochoOutputEdit
             (From targetData In outputData.C_ZaiMotochoMeisai
              Group By key = 0 Into g = Group
              Select New MaxLengthData With {
-                 .Karikata = g.Max(Function(x) Math.Abs(x.KariKingaku)),
-                 .Kashikata = g.Max(Function(y) Math.Abs(y.KashiKingaku)),
-                 .Zandaka = g.Max(Function(z) Math.Abs(z.Zandaka))
+                 .Karikata = g.Max(Function(x) If(x.IsKariKingakuNull, 0D, Math.Abs(x.KariKingaku))),
+                 .Kashikata = g.Max(Function(y) If(y.IsKashiKingakuNull, 0D, Math.Abs(y.KashiKingaku))),
+                 .Zandaka = g.Max(Function(z) If(z.IsZandakaNull, 0D, Math.Abs(z.Zandaka)))
              }).First()
 
         Return Math.Max(lengthData.Zandaka.ToString.Length,
