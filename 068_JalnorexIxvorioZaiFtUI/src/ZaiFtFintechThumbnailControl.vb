@@ -145,7 +145,6 @@ Public Class ZaiFtFintechThumbnailControl
 
             ' 処理中(作成中)は非表示にする
             picImagePreparation.Visible = False
-            SetAnalyzeAutoCheck()
             If Value Is Nothing = True Then
                 If m_Status <> ZaiFw2Const.FintechThumbnailControl.Status.Occupancy Then
                     picError.Visible = True
@@ -155,6 +154,7 @@ Public Class ZaiFtFintechThumbnailControl
                 picImage.SizeMode = PictureBoxSizeMode.CenterImage
                 picImage.Image = m_ThumbnailImage
             End If
+            SetAnalyzeAutoCheck()
         End Set
     End Property
 
@@ -386,6 +386,7 @@ CategoryAttribute("Jalnorex")> _
         focusAnimationTimer.Dispose()
         ' SetUnFocus checks for Nothing, so it can run after disposal.
         focusAnimationTimer = Nothing
+        focusAnimationPen.Dispose()
 
         FixGuide = Nothing
         m_ThumbnailImage = Nothing
@@ -556,7 +557,9 @@ CategoryAttribute("Jalnorex")> _
             focusAnimationPen.DashOffset = focusAnimationIndex
             ' Graphics from CreateGraphics are not kept, so the Refresh above erases the previous
             ' frame first. On a 130x140 image the box is 126x136 at (1,1).
-            picImage.CreateGraphics().DrawRectangle(focusAnimationPen, 1, 1, picImage.Width - focusAnimationLineThick, picImage.Height - focusAnimationLineThick)
+            Using g As Graphics = picImage.CreateGraphics()
+                g.DrawRectangle(focusAnimationPen, 1, 1, picImage.Width - focusAnimationLineThick, picImage.Height - focusAnimationLineThick)
+            End Using
             ' The offset cycles 0 to 7, one step per 250 ms tick, so the dash pattern repeats
             ' every 2 seconds.
             focusAnimationIndex = If(focusAnimationIndex = 7, 0, focusAnimationIndex + 1)
