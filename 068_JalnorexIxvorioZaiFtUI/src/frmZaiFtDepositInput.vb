@@ -181,7 +181,7 @@ Public Class frmZaiFtDepositInput
             MyBase.WndProc(m)
 
         Catch ex As Exception
-
+            UIUtil.ShowErrorMessage("メッセージ処理中に例外が発生しました。", ex)
         End Try
 
     End Sub
