@@ -513,7 +513,7 @@ Public Class frmZaiFtFinancialSelect
             Dim date1 As Date
 
             'システム日付を取得
-            date1 = Now.AddDays(-1)
+            date1 = Now.Date.AddDays(-1)
 
             ' When yesterday lies between FromJigyoNendo and yokkiDate, To is the later of From
             ' and yesterday. Otherwise To is ToJigyoNendo, or yokkiDate if From is past
