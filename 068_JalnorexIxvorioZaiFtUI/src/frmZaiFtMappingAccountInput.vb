@@ -291,11 +291,12 @@ Public Class frmZaiFtMappingAccountInput
 
             Dim dl As New ServiceGateway.ZaiFtFintechBusinessLogicGW
             ' Runs on every close that passed the checks, including F12, SF12 and the window close
-            ' box. An exception here is reported but does not cancel the close.
+            ' box. An exception here is reported and cancels the close.
             dl.SetAccountData(UserContext, accountData, fintechInfo)
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面終了中にエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Error, False)
+            e.Cancel = True
         End Try
 
     End Sub
