@@ -272,15 +272,14 @@ Public Class frmZaiFtMappingBankFileAccountInput
                           ), 1, 400)
 
                     ' The number is masked down to its last four characters. Example: "1234567"
-                    ' becomes "***4567". A non-empty number needs at least four characters; with
-                    ' fewer, the asterisk count is negative, New String throws, and the Catch
-                    ' below reports a load error.
+                    ' becomes "***4567". A number of four characters or fewer is shown without
+                    ' asterisks.
                     tmpNewRow.AccountName =
                          MidB(String.Format("{0}{1}{2}{3}",
                                                     If(act.BankName = String.Empty, String.Empty, act.BankName & Space(1)),
                                                     String.Empty,
                                                     String.Empty,
-                                                    (If(act.AccountNumber = String.Empty, String.Empty, New String("*"c, Len(act.AccountNumber) - 4))) & Strings.Right(act.AccountNumber, 4)
+                                                    (If(act.AccountNumber = String.Empty, String.Empty, New String("*"c, Math.Max(0, Len(act.AccountNumber) - 4)))) & Strings.Right(act.AccountNumber, 4)
                           ), 1, 400)
                 Else
                     ' For other data types the branch name is part of the key. When the account
@@ -302,7 +301,7 @@ Public Class frmZaiFtMappingBankFileAccountInput
                                                            If(act.BankName = String.Empty, String.Empty, act.BankName & Space(1)),
                                                            If(act.BranchName = String.Empty, String.Empty, act.BranchName & Space(1)),
                                                            If(act.AccountType = "1", "普通 ", If(act.AccountType = "2", "当座 ", "")),
-                                                           (If(act.AccountNumber = String.Empty, act.AccountName, New String("*"c, Len(act.AccountNumber) - 4))) & Strings.Right(act.AccountNumber, 4)
+                                                           (If(act.AccountNumber = String.Empty, act.AccountName, New String("*"c, Math.Max(0, Len(act.AccountNumber) - 4)))) & Strings.Right(act.AccountNumber, 4)
                                          ), 1, 400)
                 End If
 
@@ -505,8 +504,9 @@ Public Class frmZaiFtMappingBankFileAccountInput
                 End If
             End If
         Catch ex As Exception
-            ' e.Cancel is not set here, so the form still closes after this message. If the error
-            ' came after the confirm button, the flag is still True and FormClosed reports OK.
+            ' e.Cancel is not set here, so the form still closes after this message. The flag is
+            ' cleared, so FormClosed reports Cancel.
+            isNextProcessTransition = False
             UIUtil.ShowErrorMessage("画面終了中にエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Error, False)
         End Try
 
