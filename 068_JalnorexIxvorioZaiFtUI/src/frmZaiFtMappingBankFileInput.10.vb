@@ -473,7 +473,9 @@ Partial Public Class frmZaiFtMappingBankFileInput
             Dim sRect As System.Drawing.Rectangle = Screen.FromControl(Me).WorkingArea
 
             'サイズ変更
-            Me.DropDownListFrom.Width = CInt(Me.DropDownListbox.CreateGraphics().MeasureString(New String("X"c, maxLength + 1), Me.DropDownListbox.Font, 100).Width)
+            Using g As System.Drawing.Graphics = Me.DropDownListbox.CreateGraphics()
+                Me.DropDownListFrom.Width = CInt(g.MeasureString(New String("X"c, maxLength + 1), Me.DropDownListbox.Font, 100).Width)
+            End Using
             Me.DropDownListFrom.Height = Me.DropDownListbox.ItemHeight * (Me.DropDownListbox.Items.Count + 1)
             Me.DropDownListFrom.Height = Me.DropDownListbox.Height
 
@@ -490,7 +492,9 @@ Partial Public Class frmZaiFtMappingBankFileInput
 
             Me.DropDownListFrom.Visible = True
             Me.DropDownListFrom.Location = New System.Drawing.Point(guiX, guiY)
-            Me.DropDownListFrom.Width = CInt(Me.DropDownListbox.CreateGraphics().MeasureString(New String("X"c, maxLength + 1), Me.DropDownListbox.Font, 100).Width)
+            Using g As System.Drawing.Graphics = Me.DropDownListbox.CreateGraphics()
+                Me.DropDownListFrom.Width = CInt(g.MeasureString(New String("X"c, maxLength + 1), Me.DropDownListbox.Font, 100).Width)
+            End Using
         Finally
             Me.ResumeLayout()
             ' Brings this form back to the front after the drop-down form is shown.
