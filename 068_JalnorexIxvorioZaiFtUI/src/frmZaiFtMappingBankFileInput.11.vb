@@ -444,7 +444,7 @@ Partial Public Class frmZaiFtMappingBankFileInput
                 ' masked before comparing. Close requests from the close box, the system menu or
                 ' Alt+F4 are dropped, so the form is only ever hidden through Visible.
                 If (m.WParam.ToInt64() And &HFFF0) = SC_CLOSE Then Return
-                If m.WParam.ToInt64() = SC_MAXIMIZE Then Return
+                If (m.WParam.ToInt64() And &HFFF0) = SC_MAXIMIZE Then Return
             End If
             MyBase.WndProc(m)
         End Sub
