@@ -87,7 +87,7 @@ Partial Public Class frmZaiFtMappingBankFileInput
                     dgdKamokuMapping.KeyAction(GrapeCity.Win.ElTabelle.MKeyAction.MultiIns)
                     ClearMRowError(0)
                     InitMRow(0)
-                    dgdKamokuMapping.KeyAction(GrapeCity.Win.ElTabelle.MKeyAction.MultiIns)
+                    dgdKamokuMapping.KeyAction(GrapeCity.Win.ElTabelle.MKeyAction.MultiAdd)
                     dgdKamokuMapping.ActivePosition = GetNextPosition(0)
                 Case Is >= 2
                     ' With two or more rows the active row is deleted, and focus then moves to
