@@ -272,7 +272,7 @@ Partial Public Class frmZaiFtMappingBankFileInput
             hojoNaibuID = Me.GetHojoNaibuID(NullReplace.NStr(Me.GetMCell(CellName.HojoCode, i).Text))
             row.NHojoNaibuID = IIf(hojoNaibuID = -1, DBNull.Value, hojoNaibuID)
             Dim bumonRows As CmmZaiKomonsakiBumonInfoData.M_CmmZaiKomonsakiBumonInfoRow()
-            bumonRows = CType(Me.guiBumon.GuideData.M_CmmZaiKomonsakiBumonInfo.Select(String.Format("BumonCode='{0}'", NullReplace.NStr(Me.GetMCell(CellName.BumonCode, i).Text))), CmmZaiKomonsakiBumonInfoData.M_CmmZaiKomonsakiBumonInfoRow())
+            bumonRows = CType(Me.guiBumon.GuideData.M_CmmZaiKomonsakiBumonInfo.Select(String.Format("BumonCode='{0}'", NullReplace.NStr(Me.GetMCell(CellName.BumonCode, i).Text).Replace("'", "''"))), CmmZaiKomonsakiBumonInfoData.M_CmmZaiKomonsakiBumonInfoRow())
             row.NBumonNaibuID = If(bumonRows.Length = 0, DBNull.Value, bumonRows(0).NBumonNaibuID)
 
             row.NTekiyo = Me.dgdKamokuMapping.Controller.GetDBValue(GetMPosition(CellName.Tekiyo, i))
