@@ -520,7 +520,7 @@ Partial Public Class frmZaiFtMappingBankFileInput
                     InputKbn = GetMCell(CellName.SeikyuKbnValue, mrowindex).Text
 
                     ' A blank stored value gives a blank cell.
-                    If InputKbn Is String.Empty Then
+                    If String.IsNullOrEmpty(InputKbn) Then
                         GetMCell(CellName.SeikyuKbn, mrowindex).Value = String.Empty
                     Else
                         searchSeikyuKbn = Nothing
