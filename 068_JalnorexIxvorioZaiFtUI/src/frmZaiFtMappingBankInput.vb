@@ -319,11 +319,12 @@ Public Class frmZaiFtMappingBankInput
             Call Me.GetData()
             Dim bl As New ZaiFtFintechBusinessLogicGW
             ' The whole dataset is saved, including the categories kept from earlier switches. If
-            ' an exception occurs, the message is shown but the close is not cancelled.
+            ' an exception occurs, the message is shown and the close is cancelled.
             bl.SetMappingBankData(Me.UserContext, mappingBankData)
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面終了中にエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Error, False)
+            If Me.isFormLoadComplete Then e.Cancel = True
         End Try
     End Sub
 
