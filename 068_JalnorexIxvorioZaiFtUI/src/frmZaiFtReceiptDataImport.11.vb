@@ -572,7 +572,7 @@ PASSBOOK_END:
                 row.InvoiceName = "(失効)"
             Case "91"
                 row.InvoiceName = "(取消)"
-            Case "91"
+            Case "99"
                 row.InvoiceName = "(登録なし)"
             Case Else
                 row.InvoiceName = ""
