@@ -123,7 +123,7 @@ Partial Public Class frmZaiFtReceiptDataImport
                                     Dim additionalCanvasX As Integer = (newImage.Width - originalImage.Width) \ 2
                                     Dim additionalCanvasY As Integer = (newImage.Height - originalImage.Height) \ 2
                                     ' Negated to match the direction the image was turned.
-                                    Dim angleRad As Double = angleDegrees * -1 * (Math.PI / 180)
+                                    Dim angleRad As Double = CInt(angleDegrees) * -1 * (Math.PI / 180)
                                     ' The centre of the unrotated page, where RotatePoint rotates
                                     ' around.
                                     Dim centerX As Double = originalImage.Width / 2
