@@ -25,9 +25,9 @@ Partial Public Class frmZaiFtReceiptDataImport
         ' only once they pass.
         Me.isImportCheck = True
         If Me.threadAnalysis IsNot Nothing Then
-            ' A running background thread reports Background rather than Running, so both states
-            ' are tested.
-            If Me.threadAnalysis.ThreadState = System.Threading.ThreadState.Background OrElse Me.threadAnalysis.ThreadState = System.Threading.ThreadState.Running Then
+            ' ThreadState combines flags such as Background and WaitSleepJoin, so IsAlive is
+            ' tested instead.
+            If Me.threadAnalysis.IsAlive Then
                 '動作中の場合、エラーメッセージを表示する
                 UIUtil.ShowMessage(Me.UserContext, "Zai_Con_Processing", "", "", "", "", "", "")
                 Return
