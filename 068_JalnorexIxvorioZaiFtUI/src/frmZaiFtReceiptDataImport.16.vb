@@ -65,13 +65,13 @@ Partial Public Class frmZaiFtReceiptDataImport
             Dim correctFilePath As String = Path.GetFullPath(filePath).ToLower()
 
             ' Unlocking a path that was never locked does nothing.
-            If Me._lockedFiles.ContainsKey(correctFilePath) Then
-                SyncLock Me._lockedFiles
+            SyncLock Me._lockedFiles
+                If Me._lockedFiles.ContainsKey(correctFilePath) Then
                     Me._lockedFiles(correctFilePath).Close()
                     Me._lockedFiles(correctFilePath).Dispose()
                     Me._lockedFiles.Remove(correctFilePath)
-                End SyncLock
-            End If
+                End If
+            End SyncLock
         End Sub
 
         ''' <summary>
