@@ -179,6 +179,7 @@ Partial Public Class frmZaiFtReceiptDataImport
             'データテーブルの変更を確定する
             dt.AcceptChanges()
             uclShiwakeInput.dgdShiwakeDenpyo.Controller.InitCell()
+            Me.uclShiwakeInput.dgdShiwakeDenpyo.ResumeLayout(False)
             Me.uclShiwakeInput.dgdShiwakeDenpyo.SuspendLayout()
             Me.uclShiwakeInput.dgdShiwakeDenpyo.Redraw = False
 
