@@ -70,7 +70,7 @@ Partial Public Class frmZaiFtReceiptDataImport
                             'クリックされた座標がポジションデータの範囲内
                             uclShiwakeInput.dgdShiwakeDenpyo.ActiveMRowIndex = mrowIdx
                             Return
-                        ElseIf Math.Abs(nearPos - y_pos) > Math.Abs(as_Y + as_H \ 2 - y_pos) AndAlso as_X <= x_pos AndAlso as_X + as_W >= x_pos Then
+                        ElseIf (nearRowIndex = -1 OrElse Math.Abs(nearPos - y_pos) > Math.Abs(as_Y + as_H \ 2 - y_pos)) AndAlso as_X <= x_pos AndAlso as_X + as_W >= x_pos Then
                             nearPos = as_Y + as_H \ 2
                             nearRowIndex = mrowIdx
                         End If
@@ -239,7 +239,7 @@ Partial Public Class frmZaiFtReceiptDataImport
 
     Private Sub SetZoomImage(ByVal uniquKey As String, ByVal row As CZaiShiwakeListInputControlUseData.C_ZaiShiwakeListInputControlUseRow)
         If uniquKey Is Nothing Then
-            If Not IsImageImplant Then
+            If IsImageImplant Then
                 picZoomImage.ImageFiles = Nothing
                 picZoomImage.ClearAnalysisPosition()
                 picZoomImage.Page = 1
@@ -315,11 +315,11 @@ Partial Public Class frmZaiFtReceiptDataImport
             images = Nothing
         End If
 
-        If GetUseImage(imageData.UseImage, page) = 0 Then
+        If imageData IsNot Nothing AndAlso GetUseImage(imageData.UseImage, page) = 0 Then
             SetImage(images, If(shiwakeRow Is Nothing, String.Empty, shiwakeRow.AnalysisPosition), If(shiwakeRow Is Nothing, 1, shiwakeRow.ImagePageNo))
         Else
             'ポジションをセット
-            SetImage(images, If(shiwakeRow IsNot Nothing AndAlso GetUseImage(imageData.UseImage, page) = -1, shiwakeRow.AnalysisPosition, String.Empty), If(shiwakeRow Is Nothing, 1, shiwakeRow.ImagePageNo))
+            SetImage(images, If(shiwakeRow IsNot Nothing AndAlso imageData IsNot Nothing AndAlso GetUseImage(imageData.UseImage, page) = -1, shiwakeRow.AnalysisPosition, String.Empty), If(shiwakeRow Is Nothing, 1, shiwakeRow.ImagePageNo))
         End If
     End Sub
 
