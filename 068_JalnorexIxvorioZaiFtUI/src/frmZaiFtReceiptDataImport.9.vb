@@ -333,7 +333,7 @@ Partial Public Class frmZaiFtReceiptDataImport
                     End If
 
                     '20181022 勘定科目自動マッチング機能を追加 Start
-                    Dim tradeNameText As String = GetTradeNameFromFileName(requestFileInfo.FileName)
+                    Dim tradeNameText As String = GetTradeNameFromFileName(Path.GetFileName(filePath))
 
                     If analysisResult.ReturnCode = "00" Then
                         If analysisResult.ImageType = "5" AndAlso
@@ -769,6 +769,7 @@ Partial Public Class frmZaiFtReceiptDataImport
             If Not isAllAnalys Then
 
                 Dim targetRow As Integer = row
+                Dim targetData As ZaiFw2FintechAnalysisInstructData = imageAnalysisInstructDataOne
 
                 ' This queued update runs later on the UI thread, possibly after this thread
                 ' has moved on to the next file.
@@ -777,9 +778,9 @@ Partial Public Class frmZaiFtReceiptDataImport
                        Dim ctlType As Integer = -1
                        ' The type returned from the status control is written back both to the
                        ' parameters and to the list row that has the same ID.
-                       imageAnalysisInstructDataOne.ImageType = streamDataAction.UpdateStatusControl(targetRow, ctlType)
+                       targetData.ImageType = streamDataAction.UpdateStatusControl(targetRow, ctlType)
                        '台帳側の入力タイプ更新
-                       analysisListData.C_ZaiSharedImportDataList.GetRowByC_ZaiSharedImportDataListID(imageAnalysisInstructDataOne.ImageListID).ImageType = CType(imageAnalysisInstructDataOne.ImageType, ZaiFw2Const.SharedImport.ImageType).I
+                       analysisListData.C_ZaiSharedImportDataList.GetRowByC_ZaiSharedImportDataListID(targetData.ImageListID).ImageType = CType(targetData.ImageType, ZaiFw2Const.SharedImport.ImageType).I
                    End Sub))
 
             End If
