@@ -539,6 +539,7 @@ Partial Public Class frmZaiFtReceiptDataImportThumbnail
 
             ' The UI thread blocks here until the tool closes.
             cutProcess.WaitForExit()
+            cutProcess.Dispose()
 
             ' 帳票ポストへの送信は行わない場合処理をスキップ
             If String.Concat(RegUtil.GetSettingString("ReceiptDispatchDisabled", Nothing), "").ToUpper() = "Y" Then
@@ -586,9 +587,8 @@ Partial Public Class frmZaiFtReceiptDataImportThumbnail
                         Dim thumbnailCount As Integer = Me.pnlThumbnail.Controls.Count - 1
 
                         ' thumbnailCount is the last control index, compared with the last
-                        ' index of the current page. Page 2 with 20 per page gives (2 × 20) −
-                        ' 1 = 39.
-                        If thumbnailCount > ((Me.imagePage * Me.imagePageMaxCount) - 1) Then
+                        ' index within one page. 20 per page gives 20 − 1 = 19.
+                        If thumbnailCount >= (Me.imagePageMaxCount - 1) Then
                             '次ページを跨ぐ場合
                             If Me.pnlThumbnail.Controls.Count = Me.imagePageMaxCount Then
                                 ' A page-move control is added only when the panel holds
