@@ -52,12 +52,15 @@ Partial Public Class frmZaiFtReceiptDataImportThumbnail
             ' under its old path; any other rename re-keys it.
             If e.Name.StartsWith(e.OldName, StringComparison.Ordinal) AndAlso tmpFileName.StartsWith("~") AndAlso tmpFileName.ToUpper.EndsWith(".TMP") Then
 
-                If thumbnailGetReadyList.ContainsKey(e.OldFullPath.ToLower) Then
+                visitThumbnail = Nothing
+                SyncLock thumbnailGetReadyList
+                    thumbnailGetReadyList.TryGetValue(e.OldFullPath.ToLower, visitThumbnail)
+                End SyncLock
+                If visitThumbnail IsNot Nothing Then
                     ' Waits half a second before rereading the old path, so the replacement file
                     ' described in the remarks can be written back under the original name.
                     Thread.Sleep(500)
 
-                    visitThumbnail = thumbnailGetReadyList(e.OldFullPath.ToLower)
                     ' The old image's hash is taken out of the duplicate count before rehashing,
                     ' so the reloaded file is not counted as a duplicate of itself. A count that
                     ' reaches zero is removed, so the dictionary holds only positive counts.
