@@ -46,6 +46,7 @@ Partial Class frmZaiFtReceiptDataImportThumbnail
                         Me.SetThumbnailContorlImage(obj, False, True, Nothing, New Byte() {0})
                         Return
                     End If
+                    Throw
                 End Try
 
                 If Me.isImageThumbnailLoopExit = True Then
@@ -154,6 +155,7 @@ Partial Class frmZaiFtReceiptDataImportThumbnail
             End If
 
             Dim isSizeOver As Boolean = False
+            Dim isResized As Boolean = False
 
             '2014/12/11 ADD START
             '画像サイズが制限値を超える場合、画像を圧縮
@@ -183,8 +185,11 @@ Partial Class frmZaiFtReceiptDataImportThumbnail
                     g = Nothing
                     wk_image.Dispose()
                     wk_image = Nothing
+                    CopiedBit.Dispose()
+                    CopiedBit = Nothing
 
                     obj.PDFImagePath = New List(Of String) From {resizeImagePath}
+                    isResized = True
 
 
                 Else
@@ -224,6 +229,7 @@ Partial Class frmZaiFtReceiptDataImportThumbnail
                         CopiedBit = Nothing
 
                         obj.PDFImagePath = New List(Of String) From {resizeImagePath} '2017/02/23 CHANGE PDFImagePathはPDFの時に先頭ページのイメージ格納パスである、ZaiFwFintechUILogic.CreateAnalysisDataでPDFImagePath(0)を参照している
+                        isResized = True
 
                         wk_Info = New System.IO.FileInfo(resizeImagePath)
                         If wk_Info.Length > Me.imageFileMaxSize Then
@@ -232,6 +238,7 @@ Partial Class frmZaiFtReceiptDataImportThumbnail
                             isSizeOver = True
                         End If
                     End If
+                    wk_rect.Dispose()
                 End If
             End If
             '2014/12/11 ADD END
@@ -244,12 +251,12 @@ Partial Class frmZaiFtReceiptDataImportThumbnail
             End If
 
             'PDFの場合、PDF画像抽出の元ファイルを保存する
-            If obj.PDFSplitFiles Is Nothing OrElse obj.PDFSplitFiles.Count = 0 Then
+            If (obj.PDFSplitFiles Is Nothing OrElse obj.PDFSplitFiles.Count = 0) AndAlso Not isResized Then
                 '2016/01/26 ADD START
                 ' PDFの画像変換元となるオリジナルファイルのパスがPdfImagePathとファイル名による差し替えでnullになっているため作るよう変更した
                 Dim newFilePath As String = System.IO.Path.Combine(WorkPath, System.IO.Path.GetFileName(imagePath))
 
-                ' This runs when no split information exists, which covers every non-PDF. The
+                ' This runs when neither split information nor a resized image exists. The
                 ' bytes read above are written under the original file name in WorkPath, and
                 ' PDFImagePath ends up pointing at this copy.
                 System.IO.File.WriteAllBytes(newFilePath, buff)
