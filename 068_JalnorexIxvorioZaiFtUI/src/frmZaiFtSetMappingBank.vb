@@ -68,7 +68,7 @@ Public Class frmZaiFtSetMappingBank
          End If
          ' This runs after the category is selected because the genre list is filtered by the
          ' selected category.
-         SetGenreList(True)
+         If iSelected <> -1 Then SetGenreList(True)
 
          'データ条件
 
