@@ -298,8 +298,8 @@ Public Class frmZaiFtSetMappingBankFile
 
             ' Duplicate key: office, client, account subject, in/out, summary text, summary
             ' condition and data type. The account's sub-account counts only when that subject
-            ' requires one. Store name and its condition are not part of the key, so rules that
-            ' differ only by store name count as the same rule.
+            ' requires one. With DataType "1", store name and its condition are also part of the
+            ' key.
             Dim duplicateRows = FintechMappingBankFileData.M_ZaiFintechMappingBankFile.Where(
                Function(x) x.JimushoID = UserContext.JimushoID AndAlso
                              x.NaibuID = UserContext.Komonsaki.NaibuID AndAlso
@@ -308,6 +308,8 @@ Public Class frmZaiFtSetMappingBankFile
                              x.InOutKbn = (cboInOutKbn.SelectedIndex + 1).ToString() AndAlso
                              x.Summary = txtSummary.Text AndAlso
                              x.SummaryConditions = cboSummaryConditions.SelectedIndex.ToString() AndAlso
+                             (Me.DataType <> "1" OrElse (x.RiyoStoreName = txtRiyoStoreName.Text AndAlso
+                                x.RiyoStoreConditions = cboRiyoStoreConditions.SelectedIndex.ToString())) AndAlso
                              x.DataType = Me.DataType)
 
             '20200818	UseEnterが動かない	要望
@@ -767,7 +769,7 @@ Public Class frmZaiFtSetMappingBankFile
             '帳簿のみ保存の特例
             Dim SeikyuKbn As ZaiFwSeikyuKbnData
             Dim SeikyuKbnList = SeikyuLogicGW.GetSeikyuKbn(Me.UserContext, Me.ShiwakeDate, True, True)
-            SeikyuKbn = SeikyuKbnList.FirstOrDefault(Function(x) If(Me.Seikyukbn <> String.Empty, x.SeikyuKbn = Me.Seikyukbn, x.SeikyuKbn = Me.cboSeikyuKbn.SelectedItem.Value.ToString))
+            SeikyuKbn = SeikyuKbnList.FirstOrDefault(Function(x) If(Me.cboSeikyuKbn.SelectedItem Is Nothing, x.SeikyuKbn = Me.Seikyukbn, x.SeikyuKbn = Me.cboSeikyuKbn.SelectedItem.Value.ToString))
             If SeikyuKbn Is Nothing Then SeikyuKbn = New ZaiFwSeikyuKbnData
 
 
