@@ -390,6 +390,10 @@ Partial Public Class frmZaiFtSharedImport
         ' inserted after.
         Me.uclShiwakeInput.dgdShiwakeDenpyo.ActiveMRowIndex = activeRowIndex + If(isBefore, 0, 1)
 
+        Me.uclShiwakeInput.dgdShiwakeDenpyo.Redraw = True
+        Me.uclShiwakeInput.dgdShiwakeDenpyo.ResumeLayout()
+        Me.uclShiwakeInput.dgdShiwakeDenpyo.ResumeLayout()
+
 
     End Sub
 
