@@ -75,7 +75,6 @@ Partial Public Class frmZaiFtSharedImport
                     Return
                 End If
                 '画面下段の並び
-                uclShiwakeInput.dgdShiwakeDenpyo.KeyAction(MKeyAction.DeleteRow)
 
                 '選択準備、画面下段の変更後仕訳明細を取得する
                 sihwakeViewRow = uclShiwakeInput.GetSihwakeViewRow(uclShiwakeInput.ActiveDataRowIndex) '選択行
