@@ -342,7 +342,7 @@ Partial Public Class frmZaiFtSharedImport
             If sharedImportData.FintechInfoData.M_ZaiFintechInfo(0).Filler2 Then
                 ' Rows are sorted by trade date only for SmartStorage with Filler2 set.
                 ' Otherwise the service order is kept.
-                items = importData.Accountings.OrderBy(Function(x) x.TradeDate.Value).ToList
+                items = importData.Accountings.OrderBy(Function(x) If(x.TradeDate Is Nothing, Date.MinValue, x.TradeDate.Value)).ToList
             Else
                 items = importData.Accountings
             End If
