@@ -124,6 +124,7 @@ Partial Public Class frmZaiFtSharedImport
                                 rowOfAccountingDataList.Shohizeigaku += rowOfSeikyuKanriList.Shohizeigaku
                                 shiwakeData.C_ZaiShiwakeListInputControlUse.RemoveC_ZaiShiwakeListInputControlUseRow(rowOfSeikyuKanriList)
                                 otherRow = Nothing
+                                Exit For
                             Else
                                 otherRow = rowOfAccountingDataList
                             End If
@@ -142,6 +143,7 @@ Partial Public Class frmZaiFtSharedImport
                                 End If
 
                                 shiwakeData.C_ZaiShiwakeListInputControlUse.RemoveC_ZaiShiwakeListInputControlUseRow(rowOfAccountingDataList)
+                                Exit For
                             ElseIf totalKingaku + rowOfAccountingDataList.Kingaku < 0 Then
                                 ' The row is smaller than the remainder, so it is fully absorbed.
                                 ' For example, -5000 and 2000 leave -3000, and the next row is
@@ -159,6 +161,7 @@ Partial Public Class frmZaiFtSharedImport
                                 rowOfAccountingDataList.Kingaku += totalKingaku
                                 rowOfAccountingDataList.Shohizeigaku += totalShohizeigaku
                                 otherRow = rowOfAccountingDataList
+                                Exit For
                             End If
                         End If
                     Next
