@@ -425,7 +425,7 @@ Partial Public Class frmZaiFtSharedMappingBase : Inherits frmZaiFwFormBase
                 Return 'Close無効
 
             ElseIf m.Msg = WM_SYSCOMMAND _
-                    AndAlso m.WParam.ToInt64() = SC_MAXIMIZE Then
+                    AndAlso (m.WParam.ToInt64() And &HFFF0L) = SC_MAXIMIZE Then
                 Return '最大化無効
 
             End If
