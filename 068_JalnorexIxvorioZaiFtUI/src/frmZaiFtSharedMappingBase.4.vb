@@ -96,7 +96,7 @@ Partial Public Class frmZaiFtSharedMappingBase
                             Dim strArr() As String = Split(str, vbCrLf)
                             Dim mojisu As Integer = CType(dgdMapping.ActiveCell.Editor, GrapeCity.Win.ElTabelle.Editors.TextEditor).CursorPosition
                             'バイト数が1行の文字数を超えていれば無効
-                            If sJIS.GetByteCount(str.Substring(0, mojisu).Replace(vbCrLf, "")) >= (tekiyoMaxLength - 2) / 2 Then
+                            If mojisu > str.IndexOf(vbCrLf) Then
                                 If sJIS.GetByteCount(strArr(1)) >= (tekiyoMaxLength - 2) / 2 Then
                                     e.Handled = True
                                 End If
@@ -244,11 +244,11 @@ Partial Public Class frmZaiFtSharedMappingBase
 
             Select Case dgdMapping.ActiveCellKey
                 Case "SeikyuKbn_Input"
-                    ' A click while the list is open syncs its selection to the item whose Name
+                    ' A click while the list is open syncs its selection to the item whose Code
                     ' equals the cell text. Otherwise the selection is cleared so no unrelated
                     ' item stays highlighted.
                     If e.Name = GrapeCity.Win.ElTabelle.CellNotifyEvents.Click AndAlso Me.DropDownListbox.Visible = True Then
-                        If seikyuKbnList.Values.Any(Function(x) x.Name = dgdMapping.ActiveCell.Text) Then
+                        If seikyuKbnList.Values.Any(Function(x) x.Code.ToString() = dgdMapping.ActiveCell.Text) Then
                             DropDownListboxSelect(dgdMapping.ActiveCell.Text)
                         Else
                             DropDownListbox.SelectedItem = Nothing
