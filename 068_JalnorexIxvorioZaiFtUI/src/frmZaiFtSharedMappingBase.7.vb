@@ -93,7 +93,7 @@ Partial Public Class frmZaiFtSharedMappingBase
                         End If
                     End If
                 End If
-                dgdMapping.RemoveMRow(index)
+                dgdMapping.RemoveMRow(index2)
                 m_MappingData.M_ZaiSharedImportMapping.RemoveM_ZaiSharedImportMappingRow(srcRowData)
                 Me.SetRegistMRowIndex()
                 dgdMapping.MaxMRows -= 1
