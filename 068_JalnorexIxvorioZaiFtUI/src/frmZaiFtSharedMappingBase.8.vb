@@ -466,7 +466,9 @@ Partial Public Class frmZaiFtSharedMappingBase
       Y = offsett.Y + r.Bottom - 1
       Dim workingArea As Rectangle = Screen.FromControl(Me).WorkingArea
 
-      DropDownListFrom.Width = CInt(DropDownListbox.CreateGraphics().MeasureString(New String("X"c, maxLength + 1), DropDownListbox.Font, 100).Width)
+      Using g As System.Drawing.Graphics = DropDownListbox.CreateGraphics()
+        DropDownListFrom.Width = CInt(g.MeasureString(New String("X"c, maxLength + 1), DropDownListbox.Font, 100).Width)
+      End Using
       DropDownListFrom.Height = DropDownListbox.ItemHeight * (DropDownListbox.Items.Count() + 1)
       DropDownListFrom.Height = DropDownListbox.Height
       Dim h As Integer = DropDownListbox.Height
@@ -480,7 +482,9 @@ Partial Public Class frmZaiFtSharedMappingBase
       DropDownListFrom.Visible = True
       DropDownListFrom.Location = New Point(X, Y)
 
-      DropDownListFrom.Width = CInt(DropDownListbox.CreateGraphics().MeasureString(New String("X"c, maxLength + 1), DropDownListbox.Font, 100).Width)
+      Using g2 As System.Drawing.Graphics = DropDownListbox.CreateGraphics()
+        DropDownListFrom.Width = CInt(g2.MeasureString(New String("X"c, maxLength + 1), DropDownListbox.Font, 100).Width)
+      End Using
 
     Finally
       Me.ResumeLayout()
