@@ -371,7 +371,12 @@ Public Class frmZaiFtSharedMappingJiKamoku
                         Exit Sub
                     End If
                     '保存処理
-                    DataSave()
+                    Try
+                        DataSave()
+                    Catch
+                        e.Cancel = True
+                        Throw
+                    End Try
                 ElseIf result = Windows.Forms.DialogResult.No Then
                 Else
                     e.Cancel = True
