@@ -143,13 +143,15 @@ Public Class ZaiMsKakuchoHojoXlsOutputEdit
             '加工出力データ設定
             EditDataSet(Report)
         Finally
-            ' FormClose is called only if FormOpen returned. The dataset is disposed in every
-            ' case.
+            ' FormClose is called only if FormOpen returned. The dataset is disposed whenever
+            ' it has been assigned.
             If isformNo Then
                 Report.FormClose()
             End If
             '帳票データセットを解放
-            resultData.Dispose()
+            If resultData IsNot Nothing Then
+                resultData.Dispose()
+            End If
         End Try
 
     End Sub
