@@ -605,7 +605,7 @@ Public Class ZaiMsRensoTekiyoOutputEdit
 
     ' 現在表示している連想の連想コードが前の連想コードと異なる場合、
     ' 再びdetailCountを取得して、Detail-outputCountも初期化する
-    If (prevRensoKamokuCode) <> NullReplace.NInt(Fields("KamokuCode").Value) Then
+    If outputCount = 0 OrElse (prevRensoKamokuCode) <> NullReplace.NInt(Fields("KamokuCode").Value) Then
       ' Counts this account's rows across the whole table, so the rule lands right only if each
       ' account's rows are contiguous. If a code came back later, its count would restart.
       detailCount = outputData.C_ZaiRensoTekiyoOutput.Select("KamokuCode = " & NullReplace.NInt(Fields("KamokuCode").Value)).Length
@@ -614,8 +614,8 @@ Public Class ZaiMsRensoTekiyoOutputEdit
 
     ' 現在連想の各科目が持つ摘要数とDetailの回数から、線を表示するかどうかを決める
     outputCount += 1
-    ' A count of 0 draws the rule on every row. This happens when the first row's code is 0, which
-    ' matches the initial prevRensoKamokuCode, so no count is ever taken.
+    ' A count of 0 draws the rule on every row. This happens only if no row in the table matches
+    ' the current code.
     If detailCount = 0 OrElse detailCount = outputCount Then
       Me.Line4.Visible = True
     Else
