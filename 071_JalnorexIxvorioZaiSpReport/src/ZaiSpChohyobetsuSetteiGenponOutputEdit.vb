@@ -112,6 +112,8 @@ Partial Public Class ZaiSpChohyobetsuSetteiGenponOutputEdit
             Else
                 Line4.Visible = False
             End If
+        Else
+            Line4.Visible = False
         End If
         allMeisaiCounter += 1
 
