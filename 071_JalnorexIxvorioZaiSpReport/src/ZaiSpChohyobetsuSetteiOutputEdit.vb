@@ -1017,6 +1017,8 @@ Public Class ZaiSpChohyobetsuSetteiOutputEdit
 						Line4.Visible = False
 				End Select
 
+			Else
+				Line4.Visible = False
 			End If
 
 		End With
