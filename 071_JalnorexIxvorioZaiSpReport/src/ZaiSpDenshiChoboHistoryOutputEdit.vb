@@ -1256,7 +1256,7 @@ Public Class ZaiSpDenshiChoboHistoryOutputEdit
         Me.PageSettings.Orientation = GrapeCity.ActiveReports.Document.Section.PageOrientation.Landscape
         Me.PageSettings.PaperHeight = 11.69291!
         Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4
-        Me.PageSettings.PaperWidth = 8.5!
+        Me.PageSettings.PaperWidth = 8.267716!
         Me.PrintWidth = 10.45833!
         Me.Sections.Add(Me.PageHeader)
         Me.Sections.Add(Me.GroupHeader1)
