@@ -212,6 +212,7 @@ Public Class ZaiShErrorCheckListControl
         Catch ex As Exception
             ' Any failure during load is reported through ShowErrorMessage and not rethrown, so
             ' the control still appears.
+            dgdShiwakeErrorList.Redraw = True
             UIUtil.ShowErrorMessage("画面読込時に例外が発生しました。", ex)
         End Try
     End Sub
