@@ -158,9 +158,10 @@ Public Class ZaiShzUICommon
 
             Return buffer.ToString()
         Else
-            ' Without a decimal point in maxStr, the last Len(maxStr) characters of valStr are
-            ' kept: "12345" against "999" gives "345".
-            Return Mid(valStr, Len(valStr) - Len(maxStr) + 1, Len(maxStr))
+            ' Without a decimal point in maxStr, the last Len(maxStr) characters of valStr's
+            ' integer part are kept: "12345" against "999" gives "345".
+            Dim intStr As String = valStr.Split("."c)(0)
+            Return Mid(intStr, Len(intStr) - Len(maxStr) + 1, Len(maxStr))
         End If
     End Function
 
