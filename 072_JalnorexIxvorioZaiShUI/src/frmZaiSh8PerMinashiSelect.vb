@@ -251,7 +251,7 @@ Imports Jalnorex.Ixvorio.Zai.Fw.Data
                 Exit Sub
             End If
             ' Picking the same category twice is rejected. This check is only made when the second
-            ' field is validated, so IsValidForm repeats it at confirmation.
+            ' field is validated, so IsValidForm repeats it at confirmation when option ③ is chosen.
             If txtTokurei2Jigyo2.CalculateValue = txtTokurei2Jigyo1.CalculateValue Then
                 Call txtTokurei2Jigyo2.SetError()
                 Call UIUtil.ShowMessage(MyBase.UserContext, "Zai_Err_JigyoAppointment", "", "", "", "", "", "")
@@ -499,7 +499,7 @@ Imports Jalnorex.Ixvorio.Zai.Fw.Data
 
     Private Function IsValidForm() As Boolean
         '事業の重複を確認する
-        If txtTokurei2Jigyo2.Visible = True Then
+        If txtTokurei2Jigyo2.Visible = True AndAlso optTekiyoTaisho3.Checked = True Then
             txtTokurei2Jigyo2.ClearError()
             If txtTokurei2Jigyo2.CalculateValue = txtTokurei2Jigyo1.CalculateValue Then
                 txtTokurei2Jigyo2.SetError()
@@ -598,10 +598,15 @@ Imports Jalnorex.Ixvorio.Zai.Fw.Data
         '布石とした情報により画面の表示を定義
         Call SetVisibleTokurei1(isDisplayTokurei1)
         Call SetVisibleTokurei2(isDisplayTokurei2)
+        If (optTekiyoTaisho2.Checked = True AndAlso isDisplayTokurei1 = False) OrElse (optTekiyoTaisho3.Checked = True AndAlso isDisplayTokurei2 = False) Then
+            optTekiyoTaisho2.Checked = False
+            optTekiyoTaisho3.Checked = False
+            optTekiyoTaisho1.Checked = True
+        End If
         'みなし選択が全てできない場合（課税売上高がないものしか含まれていない場合）は適用対象を非表示にする
         If isDisplayTokurei1 = False AndAlso isDisplayTokurei2 = False Then
             ' The panel is only ever hidden here, never re-shown. It relies on its design-time
-            ' visibility, and with it hidden the designer default option ① stays in effect.
+            ' visibility, and with it hidden option ① is in effect.
             pnlTekiyoTaisho.Visible = False
         End If
     End Sub
