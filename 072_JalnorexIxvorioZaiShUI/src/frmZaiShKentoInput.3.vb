@@ -59,8 +59,8 @@ Partial Public Class frmZaiShKentoInput
             exResult = exCtrl.ExclusionRegister(UserContext, exShzParam, Framework.Data.ExclusionResultData.ExclusionLevel.Gougi, False)
             If exResult.CheckResult = False Then
                 Framework.UI.UIUtil.ShowMessage(UserContext, "Zai_Err_ShzExclusion")
-                Me.CloseMe()
                 Me.isExclusionErr = True
+                Me.CloseMe()
                 Exit Sub
             End If
 
@@ -99,6 +99,7 @@ Partial Public Class frmZaiShKentoInput
                 Else
 
                     e.Cancel = True
+                    Exit Sub
 
                 End If
 
