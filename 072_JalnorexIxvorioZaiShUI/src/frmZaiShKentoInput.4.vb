@@ -80,7 +80,7 @@ Partial Public Class frmZaiShKentoInput
                             chkDai5shu3.Checked = .JigyoKbn5
                         End If
                         '事業区分6
-                        chkDai6shu3.Visible = GetDai6shuVisibleValue(txtItaru3.Value, .JigyoKbn6)
+                        chkDai6shu3.Visible = GetDai6shuVisibleValue(txtItaru3.Value, Not .IsJigyoKbn6Null AndAlso .JigyoKbn6)
                         If Not .IsJigyoKbn6Null Then
                             chkDai6shu3.Checked = .JigyoKbn6
                         End If
@@ -240,7 +240,7 @@ Partial Public Class frmZaiShKentoInput
                         chkDai5shu1.Checked = .JigyoKbn5
                     End If
                     '事業区分6
-                    chkDai6shu1.Visible = GetDai6shuVisibleValue(txtItaru1.Value, .JigyoKbn6)
+                    chkDai6shu1.Visible = GetDai6shuVisibleValue(txtItaru1.Value, Not .IsJigyoKbn6Null AndAlso .JigyoKbn6)
                     If Not .IsJigyoKbn6Null Then
                         chkDai6shu1.Checked = .JigyoKbn6
                     End If
@@ -350,7 +350,7 @@ Partial Public Class frmZaiShKentoInput
                         chkDai5shu2.Checked = .JigyoKbn5
                     End If
                     '事業区分6
-                    chkDai6shu2.Visible = GetDai6shuVisibleValue(txtItaru2.Value, .JigyoKbn6)
+                    chkDai6shu2.Visible = GetDai6shuVisibleValue(txtItaru2.Value, Not .IsJigyoKbn6Null AndAlso .JigyoKbn6)
                     If Not .IsJigyoKbn6Null Then
                         chkDai6shu2.Checked = .JigyoKbn6
                     End If
@@ -460,7 +460,7 @@ Partial Public Class frmZaiShKentoInput
                         chkDai5shu4.Checked = .JigyoKbn5
                     End If
                     '事業区分6
-                    chkDai6shu4.Visible = GetDai6shuVisibleValue(txtItaru4.Value, .JigyoKbn6)
+                    chkDai6shu4.Visible = GetDai6shuVisibleValue(txtItaru4.Value, Not .IsJigyoKbn6Null AndAlso .JigyoKbn6)
                     If Not .IsJigyoKbn6Null Then
                         chkDai6shu4.Checked = .JigyoKbn6
                     End If
