@@ -28,10 +28,11 @@ Partial Public Class frmZaiShKentoInput
 
             '全ての項目が未指定ならばOK
             If txtKi1.Text = String.Empty AndAlso txtKi2.Text = String.Empty AndAlso txtKi3.Text = String.Empty AndAlso txtKi4.Text = String.Empty AndAlso
-                txtJi1.Value = Nothing AndAlso txtJi2.Value = Nothing AndAlso txtJi3.Value = Nothing AndAlso txtJi4.Value = Nothing Then
+                txtJi1.Value = Nothing AndAlso txtJi2.Value = Nothing AndAlso txtJi3.Value = Nothing AndAlso txtJi4.Value = Nothing AndAlso
+                txtItaru1.Value = Nothing AndAlso txtItaru2.Value = Nothing AndAlso txtItaru3.Value = Nothing AndAlso txtItaru4.Value = Nothing Then
 
-                ' The check for an empty screen looks only at the period numbers and the start
-                ' dates, so a screen holding nothing but end dates is also accepted.
+                ' The check for an empty screen looks at the period numbers, the start dates and
+                ' the end dates.
                 bResult = True
                 Return bResult
 
