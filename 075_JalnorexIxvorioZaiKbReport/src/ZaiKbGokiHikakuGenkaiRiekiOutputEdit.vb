@@ -314,9 +314,9 @@ Public Class ZaiKbGokiHikakuGenkaiRiekiOutputEdit
                             report.Text("Kingaku4" & "(" + outputColumnNumber.ToString + ")", Strings.RSetFormat(MeisaiRow.Kingaku4, "####,###,###", Char13, minusReplacement))
                             '４年目　構成比
                             If (MeisaiRow.Koseihi4 <> 0) Then
-                                report.Text("Koseihi4" & "(" + outputColumnNumber.ToString + ")", Strings.RSetFormat(MeisaiRow.Koseihi4, "#####0.00", Char13))
+                                report.Text("Koseihi4" & "(" + outputColumnNumber.ToString + ")", Strings.RSetFormat(MeisaiRow.Koseihi4, "#####0.00", Char13, minusReplacement))
                             Else
-                                report.Text("Koseihi4" & "(" + outputColumnNumber.ToString + ")", Strings.RSetFormat(MeisaiRow.Koseihi4, "######.##", Char13))
+                                report.Text("Koseihi4" & "(" + outputColumnNumber.ToString + ")", Strings.RSetFormat(MeisaiRow.Koseihi4, "######.##", Char13, minusReplacement))
                             End If
                             '４年目　前期増減
                             report.Text("ZenkiZougen4" & "(" + outputColumnNumber.ToString + ")", Strings.RSetFormat(MeisaiRow.ZenkiZogen4, "####,###,###", Char13, minusReplacement))
