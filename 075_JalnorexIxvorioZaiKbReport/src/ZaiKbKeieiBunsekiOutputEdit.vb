@@ -65,6 +65,7 @@ Public Class ZaiKbKeieiBunsekiOutputEdit
             For i As Integer = 0 To HyoshiHeaderDs.Length - 1
                 'フォームの設定
                 report.FormOpen(GetForm, True)
+                errorFlag = True
                 ' Layer A and layer D are always on; the rest are appended above.
                 report.LayerSet(LayerSelect)
                 '矩形・罫線・タイトル等の設定
@@ -117,6 +118,7 @@ Public Class ZaiKbKeieiBunsekiOutputEdit
                 report.Text("JimushoName", reportData.JimushoName)
                 ' Each FormOpen above is closed here before the next sheet starts.
                 report.FormClose()
+                errorFlag = False
             Next
 
             errorFlag = False
