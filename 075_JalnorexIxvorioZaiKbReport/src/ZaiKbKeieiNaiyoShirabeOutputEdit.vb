@@ -298,13 +298,13 @@ Public Class ZaiKbKeieiNaiyoShirabeOutputEdit
                         report.Text("ZaimuKingaku(6)", RSetFormat(NDec(dr.TogetsuKingaku), "####,###,###", 12, minusReplacement))
                         '当期利益/当期経費
                     Case 5
-                        report.Text("ZaimuKingaku(7)", dr.TogetsuKingaku)
+                        report.Text("ZaimuKingaku(7)", RSetFormat(NDec(dr.TogetsuKingaku), "####,###,###", 12, minusReplacement))
                         '次期経費計上見込額
                     Case 6
                         report.Text("ZaimuKingaku(8)", RSetFormat(NDec(dr.TogetsuKingaku), "####,###,###", 12, minusReplacement))
                         '次期経費充当見込額
                     Case 7
-                        report.Text("ZaimuKingaku(9)", dr.TogetsuKingaku)
+                        report.Text("ZaimuKingaku(9)", RSetFormat(NDec(dr.TogetsuKingaku), "####,###,###", 12, minusReplacement))
                     Case 8
                         '次期経費実質負担見込額	
                         report.Text("ZaimuKingaku(10)", RSetFormat(NDec(dr.TogetsuKingaku), "####,###,###", 12, minusReplacement))
