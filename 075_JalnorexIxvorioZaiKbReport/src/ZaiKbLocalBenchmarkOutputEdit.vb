@@ -80,6 +80,7 @@ Public Class ZaiKbLocalBenchmarkOutputEdit
                         ' Must be released on the thread that called WaitOne, which the
                         ' Finally guarantees.
                         mutex.ReleaseMutex()
+                        mutex.Close()
                     End Try
                 End If
 
