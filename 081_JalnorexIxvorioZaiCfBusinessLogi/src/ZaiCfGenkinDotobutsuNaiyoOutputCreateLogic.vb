@@ -36,8 +36,8 @@ Public Class ZaiCfGenkinDotobutsuNaiyoOutputCreateLogic
     Private kishuZandaka1 As Decimal = 0
     ''' <summary>
     ''' Suffixes 1 to 5 match OutputNumber. Kishu fields hold opening totals and kimatsu fields
-    ''' hold closing totals. Only RowKingakuCalc changes them, and nothing here resets them, so
-    ''' totals start at zero only on a fresh instance of this class.
+    ''' hold closing totals. RowKingakuCalc adds to them, and MakeMeisai sets them back to zero
+    ''' at the start of each run.
     ''' </summary>
     Private kishuZandaka2 As Decimal = 0
     Private kishuZandaka3 As Decimal = 0
@@ -184,6 +184,17 @@ Public Class ZaiCfGenkinDotobutsuNaiyoOutputCreateLogic
 
         ' 抽出取得額 初期表示
         Dim shutokuKingaku As Decimal = 0
+
+        kishuZandaka1 = 0
+        kishuZandaka2 = 0
+        kishuZandaka3 = 0
+        kishuZandaka4 = 0
+        kishuZandaka5 = 0
+        kimatsuZandaka1 = 0
+        kimatsuZandaka2 = 0
+        kimatsuZandaka3 = 0
+        kimatsuZandaka4 = 0
+        kimatsuZandaka5 = 0
 
         Dim DataTitle1 As String = Nothing
         Dim DataTitle2 As String = Nothing
