@@ -75,6 +75,8 @@ Public Class ZaiCfKamokuOutputCreateLogic
         ' Holds the code of the last row that went through the Else branch. A following (勘)
         ' row with the same code is shown blank.
         Dim strCode As String = String.Empty
+        ' Display order of the CF line the current row belongs to.
+        Dim strOrder As String = String.Empty
         ' These are compared with the labels MakeMain copies into ShikibetsuKamokuKbn from the
         ' KbnNameID 38 entries, not with the codes 1, 2 or 3.
         Dim strKbn As String = "(勘)"
@@ -87,6 +89,10 @@ Public Class ZaiCfKamokuOutputCreateLogic
         ' The blanking depends on the sort above. Rows of one CF line with the same kind and
         ' code are adjacent, so comparing with the previous code is enough.
         For Each row In rows
+            If Not strOrder.Equals(NullReplace.NStr(row("DisplayOrder"))) Then
+                strCode = String.Empty
+                strOrder = NullReplace.NStr(row("DisplayOrder"))
+            End If
             '(勘)の名称は表示しない
             If NullReplace.NStr(row("ShikibetsuKamokuKbn")).Equals(strKbn) _
                 AndAlso strCode.Equals(NullReplace.NStr(row("ZaimuChoseiKamokuCode"))) Then
@@ -206,13 +212,13 @@ Public Class ZaiCfKamokuOutputCreateLogic
                 End If
 
                 ' 項目表示区分が「小計」「合計」の場合
-                If outputRow.MidashiMeisaiKbn.Equals("2") Or outputRow.MidashiMeisaiKbn.Equals("4") Then
+                If NullReplace.NStr(cfKamokuData.M_ZaiCFKamoku.DefaultView.Item(i).Item("MidashiMeisaiKbn")).Equals("2") Or NullReplace.NStr(cfKamokuData.M_ZaiCFKamoku.DefaultView.Item(i).Item("MidashiMeisaiKbn")).Equals("4") Then
 
                     ' 加減区分は発生しないため「Null」を設定
                     outputRow.NKagenKbn = DBNull.Value
-                    ' The 2 and 4 checked above are compared with the name text copied at the
-                    ' top of the loop, not with the raw code. Subtotal and total lines get one
-                    ' row per reference, with all account columns null.
+                    ' The 2 and 4 checked above are compared with the line's raw display kind
+                    ' code, not with the name text copied at the top of the loop. Subtotal and
+                    ' total lines get one row per reference, with all account columns null.
                     outputRow.NZaimuChoseiKamokuCode = DBNull.Value
                     outputRow.NShikibetsuKamokuKbn = DBNull.Value
                     outputRow.NZaimuKamokuName = DBNull.Value
