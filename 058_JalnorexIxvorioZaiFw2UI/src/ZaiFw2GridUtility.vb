@@ -50,7 +50,7 @@ Public Class ZaiFw2GridUtility
 
         '対象Sheetチェック
         If targetSheet Is Nothing Then
-            Throw New ArgumentNullException("JalnorexMultiRowSheetEx が Null です。", "targetSheet")
+            Throw New ArgumentNullException("targetSheet", "JalnorexMultiRowSheetEx が Null です。")
         ElseIf setPosition.IsEmpty Then
             ' Same cap on a plain sheet. With MaxRows 30 and 12 rows visible the top is at
             ' most 18. Only the column of a larger target is kept.
