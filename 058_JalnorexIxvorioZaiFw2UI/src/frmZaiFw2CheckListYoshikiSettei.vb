@@ -174,7 +174,8 @@ Public Class frmZaiFw2CheckListYoshikiSettei
     ''' </summary>
     ''' <remarks></remarks>
     Friend Sub GetData()
-        ' Writes only the first row, so the table must hold at least one row at this point.
+        ' Writes only the first row; with no row, as on the display side, nothing is written.
+        If outputStyleData.M_ZaiOutputStyle.Count = 0 Then Exit Sub
         Dim row As Zai.Fw.Data.ZaiOutputStyleData.M_ZaiOutputStyleRow = outputStyleData.M_ZaiOutputStyle(0)
 
         If optZeigakuGedanOutput1.Checked Then
