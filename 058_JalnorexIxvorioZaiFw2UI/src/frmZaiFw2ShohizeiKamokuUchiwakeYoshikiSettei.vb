@@ -188,8 +188,7 @@ Public Class frmZaiFw2ShohizeiKamokuUchiwakeYoshikiSettei
     ''' <remarks></remarks>
     Protected Overrides Function PageSave() As Boolean
 
-        ' GetData indexes row 0 directly, so M_ZaiOutputStyle must hold at least one row when the
-        ' page is saved.
+        ' GetData writes into row 0; with no row in M_ZaiOutputStyle it writes nothing.
         GetData()
 
     End Function
@@ -199,6 +198,7 @@ Public Class frmZaiFw2ShohizeiKamokuUchiwakeYoshikiSettei
     ''' </summary>
     ''' <remarks></remarks>
     Friend Sub GetData()
+        If outputStyleData.M_ZaiOutputStyle.Count = 0 Then Exit Sub
 
         '帳票様式データの各レコードに対しての処理
         With outputStyleData.M_ZaiOutputStyle(0)
