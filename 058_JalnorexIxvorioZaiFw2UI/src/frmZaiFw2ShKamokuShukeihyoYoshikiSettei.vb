@@ -133,6 +133,9 @@ Public Class frmZaiFw2ShKamokuShukeihyoYoshikiSettei
     ''' データの取得
     ''' </summary>
     Friend Sub GetData()
+        If outputStyleData.M_ZaiOutputStyle.Count = 0 Then
+            Exit Sub
+        End If
 
         ' If no option is checked, this Else branch also stores "2".
         If Me.optPrintHojoKbn0.Checked Then
