@@ -156,6 +156,9 @@ Public Class frmZaiFw2NikiHikakuSonnekiSettei
     ''' データをセットして返す
     ''' </summary>
     Friend Sub GetData()
+        If Me.OutputStyleData.M_ZaiOutputStyle.Count = 0 Then
+            Exit Sub
+        End If
         ' 決算仕訳
         If optNikiHikakuSonnekiKessanShiwakeKbn0.Checked Then
             ' Each setting is derived only from whether option 0 is checked, so exactly one of the
