@@ -172,10 +172,13 @@ Public Class frmZaiFw2NikiHikakuTaishakuSettei
     End Function
 
     ''' <summary>
-    ''' Expects OutputStyleData to hold at least row 0. When neither button in a group is checked,
+    ''' Writes nothing when OutputStyleData holds no row 0. When neither button in a group is checked,
     ''' the Else branch stores the second option: False, TanniKbnSenYen, ZenkiOutputDougetu.
     ''' </summary>
     Friend Sub GetData()
+        If Me.OutputStyleData.M_ZaiOutputStyle.Count = 0 Then
+            Exit Sub
+        End If
         If optNikiHikakuTaishakuKessanShiwakeKbn0.Checked = True Then
             Me.OutputStyleData.M_ZaiOutputStyle(0).NikiHikakuTaishakuKessanShiwakeKbn = True
         Else
