@@ -159,6 +159,9 @@ Public Class frmZaiFw2KeieiNaiyoShirabeYoshikiSettei
     End Function
     ''' <summary>データを各オブジェクトにセット</summary>
     Friend Sub GetData()
+        If rowOutputStyleData Is Nothing Then
+            Exit Sub
+        End If
 
         '①経営内容しらべ出力区分
         If Me.chkKbKeieiShirabeOutputKbn.Checked = True Then
