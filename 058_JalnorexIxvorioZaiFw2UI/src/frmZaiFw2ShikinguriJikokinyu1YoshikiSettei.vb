@@ -163,6 +163,9 @@ Public Class frmZaiFw2ShikinguriJikokinyu1YoshikiSettei
     ''' </summary>
     ''' <remarks></remarks>
     Friend Sub GetData()
+        If rowOutputStyleData Is Nothing Then
+            Exit Sub
+        End If
         '******************************************************************************
         ' レイアウト
         '******************************************************************************
