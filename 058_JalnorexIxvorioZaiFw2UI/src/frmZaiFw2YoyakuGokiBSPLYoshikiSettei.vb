@@ -121,6 +121,9 @@ Public Class frmZaiFw2YoyakuGokiBSPLYoshikiSettei
     ''' branch writes a value, so all four fields are always overwritten.
     ''' </summary>
     Friend Sub GetData()
+        If rowOutputStyleData Is Nothing Then
+            Exit Sub
+        End If
 
         If Me.chkKbYoyaku5kiOutputKbn.Checked = True Then
             rowOutputStyleData.KbYoyaku5kiOutputKbn = True
