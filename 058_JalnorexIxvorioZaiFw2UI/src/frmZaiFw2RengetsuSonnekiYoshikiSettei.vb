@@ -54,7 +54,7 @@ Public Class frmZaiFw2RengetsuSonnekiYoshikiSettei
             ' outDataが存在する場合
             If outputStyleData.M_ZaiOutputStyle.Count <> 0 Then
                 ' Only the first style row is shown and edited. rowOutputStyleData is assigned
-                ' only here, so GetData needs this page to have been shown with at least one row.
+                ' only here; until then GetData writes nothing.
                 rowOutputStyleData = outputStyleData.M_ZaiOutputStyle(0)
 
                 '表示処理（部分）
@@ -130,6 +130,9 @@ Public Class frmZaiFw2RengetsuSonnekiYoshikiSettei
     ' </summary>
     '-------------------------------------------------------------------------------
     Friend Sub GetData()
+        If rowOutputStyleData Is Nothing Then
+            Exit Sub
+        End If
         '予約印刷時の決算仕訳
         If Me.optRengetsuPLPrintYoyakuKessanShiwakeKbn1.Checked Then
             rowOutputStyleData.RengetsuPLPrintYoyakuKessanShiwakeKbn = KessanShiwakekbnFukumanai
