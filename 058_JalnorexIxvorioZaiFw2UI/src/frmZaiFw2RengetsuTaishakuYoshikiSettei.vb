@@ -100,12 +100,15 @@ Public Class frmZaiFw2RengetsuTaishakuYoshikiSettei
     ''' <summary>ページ遷移時の処理</summary>
     Protected Overrides Function PageSave() As Boolean
 
-        ' Writes into the row chosen in PageAfterSelect, so it needs that method to have run first
-        ' with at least one style row.
+        ' Writes into the row chosen in PageAfterSelect; with no style row there, nothing is
+        ' written.
         Me.GetData()
     End Function
 
     Friend Sub GetData()
+        If rowOutputStyleData Is Nothing Then
+            Exit Sub
+        End If
         ' Only "含まない" gives False; any other state, including neither option checked, saves True.
         If Me.optRengetsuBSPrintYoyakuKessanShiwakeKbn1.Checked Then
             Me.rowOutputStyleData.RengetsuBSPrintYoyakuKessanShiwakeKbn = False
