@@ -212,6 +212,9 @@ Public Class frmZaiFw2RengetsuSonnekihyoYoshikiSettei
     ' 備考      : 
     '*******************************************************************************
     Friend Sub GetData()
+        If rowOutputStyleData Is Nothing Then
+            Exit Sub
+        End If
         '出力様式データセット
         '経営分析資料出力する
         If chkKbRengetsuSonnekiOutputKbn.Checked = True Then
