@@ -191,6 +191,9 @@ Public Class frmZaiFw2FuriKaeDenpyoYoshikiSettei
     '各コントロールの値を取得する（振替伝票出力）
     '----------------------------------------------
     Friend Sub GetData()
+        If rowOutputStyleData Is Nothing Then
+            Exit Sub
+        End If
 
         '------------------------------------------------------------------
         '伝票様式マスタ
