@@ -337,6 +337,9 @@ Partial Public Class frmZaiFw2ShisanhyoYoshikiSettei
     ''' EigyoForm. Row fields that panel has no buttons for keep their stored values.
     ''' </summary>
     Friend Sub GetData()
+        If rowOutputStyleData Is Nothing Then
+            Exit Sub
+        End If
 
         '選択インデックスに対する帳票様式区分の取得
         rowOutputStyleData.ShisanhyoPaperKbn = shisanhyoPaperKbnId(cboShisanhyoPaperKbn.SelectedIndex)
