@@ -329,6 +329,9 @@ Public Class frmZaiFw2ShiwakeNikkichoYoshikiSettei
     End Function
 
     Friend Sub GetData()
+        If rowOutputStyleData Is Nothing Then
+            Exit Sub
+        End If
         '月ごとに改頁する設定の取得
         If optNikkiChangePageMonthlyKbn0.Checked Then
             rowOutputStyleData.NikkiChangePageMonthlyKbn = False
