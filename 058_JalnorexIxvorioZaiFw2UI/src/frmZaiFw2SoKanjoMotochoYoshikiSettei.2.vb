@@ -531,6 +531,9 @@ Partial Public Class frmZaiFw2SoKanjoMotochoYoshikiSettei
     ''' </summary>
     ''' <remarks></remarks>
     Friend Sub GetData()
+        If rowOutputStyleData Is Nothing Then
+            Exit Sub
+        End If
 
         '累計区分
         If Me.optMotoRuikeiKbn1.Checked = True Then
