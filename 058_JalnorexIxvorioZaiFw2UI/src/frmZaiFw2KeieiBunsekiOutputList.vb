@@ -482,6 +482,9 @@ Public Class frmZaiFw2KeieiBunsekiOutputList
     ''' wrong report.
     ''' </summary>
     Friend Sub GetData()
+        If rowOutputStyleData Is Nothing Then
+            Exit Sub
+        End If
         '業種に応じて行位置をずらすためのインデックス
         Dim intNum As Integer
 
