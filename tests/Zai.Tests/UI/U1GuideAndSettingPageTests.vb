@@ -135,6 +135,40 @@ Public Class U1GuideAndSettingPageTests
     Private Shared ReadOnly KnownPageGaps As String() = {
     }
 
+    ''' <summary>
+    ''' A client with no output style saved yet (no M_ZaiOutputStyle row, moved aside here): the receipt book's style page
+    ''' shows with its Designer choices, and closing the host hands nothing to store and shows no error box.
+    ''' </summary>
+    <Fact>
+    Public Sub StylePageOfAClientWithNoStyleRowClosesWithoutAnError()
+        Dim failure As String = Nothing
+        Db.Exec("UPDATE M_ZaiOutputStyle SET NaibuID = @p0 WHERE JimushoID = '0001' AND NaibuID = @p1", -1, 1)
+        Try
+            UiThread.Run(Sub()
+                             failure = Watch(Sub(menu, mark)
+                                                 Dim before As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
+                                                 FormController.Instance.Open("frmZaiShShohyoHozonchoOutput", menu, Nothing)
+                                                 Dim owner As Form = Application.OpenForms.Cast(Of Form)().First(Function(f) Not before.Contains(f) AndAlso f.GetType().Name = "frmZaiShShohyoHozonchoOutput")
+                                                 mark()
+                                                 Dim host As New frmZaiFw2PrintStyleInput() With {.UserContext = menu.UserContext}
+                                                 Try
+                                                     host.Show(owner)
+                                                     Application.DoEvents()
+                                                     host.Close()
+                                                     Application.DoEvents()
+                                                 Finally
+                                                     host.Dispose()
+                                                     owner.Close()
+                                                     Application.DoEvents()
+                                                 End Try
+                                             End Sub)
+                         End Sub)
+        Finally
+            Db.Exec("UPDATE M_ZaiOutputStyle SET NaibuID = @p0 WHERE JimushoID = '0001' AND NaibuID = @p1", 1, -1)
+        End Try
+        Assert.True(failure Is Nothing, failure)
+    End Sub
+
     <Fact>
     Public Sub DetailedSlipSearchOpensFromTheSlipSearchButton()
         Dim dialogs As New List(Of String)()
