@@ -330,7 +330,7 @@ Public Class frmZaiFtSharedImportShiji
         End If
 
         '昨日
-        Dim yesterday As Date = Now.AddDays(-1)
+        Dim yesterday As Date = Now.Date.AddDays(-1)
         ' When yesterday falls in the fiscal year, To becomes yesterday, or equals From if From is
         ' already later, so the range is never reversed.
         If CDate(UserContext.Komonsaki.FromJigyoNendo) <= yesterday AndAlso CDate(yokkiDate) >= yesterday Then
