@@ -226,6 +226,7 @@ Partial Public Class frmZaiFtMappingBankFileInput
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面終了中にエラーが発生しました。", ex)
+            If isFormLoadComplete Then e.Cancel = True
         Finally
             isClosing = False
             isLeaveProc = False
