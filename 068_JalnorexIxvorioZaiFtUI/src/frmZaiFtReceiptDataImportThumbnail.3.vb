@@ -414,9 +414,11 @@ Partial Public Class frmZaiFtReceiptDataImportThumbnail
                                     Me.frmVoucherImage.ImageFiles = Nothing
                                 End If
                             End If
-                            Dim thumbnail As ZaiFtFintechThumbnailControl
-                            If Me.thumbnailGetReadyList.ContainsKey(e.FullPath.ToLower) Then
-                                thumbnail = Me.thumbnailGetReadyList(e.FullPath.ToLower)
+                            Dim thumbnail As ZaiFtFintechThumbnailControl = Nothing
+                            SyncLock Me.thumbnailGetReadyList
+                                Me.thumbnailGetReadyList.TryGetValue(e.FullPath.ToLower, thumbnail)
+                            End SyncLock
+                            If thumbnail IsNot Nothing Then
                                 If thumbnail.ImageHash IsNot Nothing Then
                                     ' The key is the hash bytes as upper-case hex without dashes,
                                     ' e.g. bytes 0A FF 3C give "0AFF3C". The old hash is released
