@@ -139,12 +139,12 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
                         If cellText.IndexOf(vbCrLf) <> -1 Then
                             Dim lines As String() = Split(cellText, vbCrLf)
                             Dim cursorPos As Integer = CType(dgdShiwakeDenpyo.ActiveCell.Editor, GrapeCity.Win.ElTabelle.Editors.TextEditor).CursorPosition
-                            ' With two lines, the cursor's line is chosen by the bytes before the
-                            ' cursor with the CRLF removed: at or past half the limit, the second
-                            ' line is checked, otherwise the first. Each line may hold up to
+                            ' With two lines, the cursor's line is chosen by the cursor's position
+                            ' against the line break: past it, the second line is checked,
+                            ' otherwise the first. Each line may hold up to
                             ' (tekiyoMaxLength - 2) / 2 bytes, for example 20 bytes when the limit
                             ' is 42.
-                            If sJIS.GetByteCount(cellText.Substring(0, cursorPos).Replace(vbCrLf, "")) >= (tekiyoMaxLength - 2) / 2 Then
+                            If cursorPos > cellText.IndexOf(vbCrLf) Then
                                 If sJIS.GetByteCount(lines(1)) >= (tekiyoMaxLength - 2) / 2 Then
                                     e.Handled = True
                                 End If
