@@ -274,7 +274,7 @@ Partial Public Class frmZaiSh6ShuMinashiSelect
             End If
 
             ' The two businesses of special rule 2 must differ. The same check is repeated in
-            ' IsValidForm for when this editor was never modified.
+            ' IsValidForm, when ③ is chosen, for when this editor was never modified.
             If txtTokurei2Jigyo2.CalculateValue = txtTokurei2Jigyo1.CalculateValue Then
                 txtTokurei2Jigyo2.SetError()
                 ShowMessage(Me.UserContext, "Zai_Err_JigyoAppointment", "", "", "", "", "", "")
@@ -720,9 +720,9 @@ Partial Public Class frmZaiSh6ShuMinashiSelect
     ' -------------------------------------------------------------------------------   
     Private Function IsValidForm() As Boolean
 
-        ' The rule ③ check applies only while its controls are shown. When hidden, the form is
-        ' valid and the stored pair is still written back.
-        If txtTokurei2Jigyo2.Visible Then
+        ' The rule ③ check applies only while its controls are shown and ③ is chosen. Otherwise
+        ' the form is valid and the stored pair is still written back.
+        If txtTokurei2Jigyo2.Visible AndAlso optTekiyoTaisho3.Checked Then
             ' 事業２が表示されている場合
 
             txtTokurei2Jigyo2.ClearError()
@@ -827,6 +827,11 @@ Partial Public Class frmZaiSh6ShuMinashiSelect
         ' despite the names.
         SetVisibleTokurei1(isTokurei2Jigyo1)
         SetVisibleTokurei2(isTokurei2Jigyo2)
+        If (optTekiyoTaisho2.Checked AndAlso Not isTokurei2Jigyo1) OrElse (optTekiyoTaisho3.Checked AndAlso Not isTokurei2Jigyo2) Then
+            optTekiyoTaisho2.Checked = False
+            optTekiyoTaisho3.Checked = False
+            optTekiyoTaisho1.Checked = True
+        End If
 
         ' With both special rules hidden, only ① remains, so the selector panel is hidden as well.
         If Not isTokurei2Jigyo1 AndAlso Not isTokurei2Jigyo2 Then
@@ -855,7 +860,7 @@ Partial Public Class frmZaiSh6ShuMinashiSelect
 
     ''' <summary>
     ''' Shows or hides every control of the rule ③ row, including its radio button. IsValidForm
-    ''' checks txtTokurei2Jigyo2.Visible to decide whether to validate ③.
+    ''' checks txtTokurei2Jigyo2.Visible and option ③ to decide whether to validate ③.
     ''' </summary>
     Private Sub SetVisibleTokurei2(ByVal isVisible As Boolean)
 
