@@ -317,6 +317,50 @@ Public Class BPjJobTests
         End Try
     End Sub
 
+    ''' <summary>The allocation job (frmZaiPjHaifusakiInput): the indirect-cost department holding the highest internal ID (B64)
+    ''' deleted with F8 and B63 typed on a blank line: as the screen closes B63 is stored under an ID of its own, not B64's.</summary>
+    <Fact>
+    Public Sub HaifusakiInputGivesTheNewDepartmentAnIdOfItsOwn()
+        Dim job As New BMenuJob(Function(f) False)
+        Dim deletedID As Integer = CInt(Db.Scalar("SELECT COALESCE(MAX(BumonNaibuID), 0) + 1 FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1"))
+        Try
+            Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, @p0, 'B64', N'B64間接費', '', '6', '0', '0', '0', 1)", deletedID)
+            job.Run("mnuPjHaifusakiInput", Sub(screen)
+                                               Dim sheet = Find(Of JalnorexMultiRowSheetEx)(screen, "dgdKansetsuhi")
+                                               Dim view As DataGridView = sheet.Controls.OfType(Of DataGridView)().Single()
+                                               For row As Integer = 0 To sheet.MaxMRows - 1
+                                                   If sheet(row, 0, 0).Text.Trim() = "B64" Then
+                                                       sheet.ActivePosition = New GrapeCity.Win.ElTabelle.MPosition(row, 0, 0)
+                                                       Application.DoEvents()
+                                                       BMenuJob.Press(screen, 8)
+                                                       Application.DoEvents()
+                                                       Exit For
+                                                   End If
+                                               Next
+                                               For row As Integer = 0 To sheet.MaxMRows - 1
+                                                   If sheet(row, 0, 0).Text.Trim() = "" Then
+                                                       For Each typed In {New With {.Column = 1, .Text = "B63間接費"}, New With {.Column = 0, .Text = "B63"}}
+                                                           sheet.ActivePosition = New GrapeCity.Win.ElTabelle.MPosition(row, typed.Column, 0)
+                                                           sheet.EditState = True
+                                                           view.EditingControl.Text = typed.Text
+                                                           sheet.EditState = False
+                                                           Application.DoEvents()
+                                                       Next
+                                                       Exit For
+                                                   End If
+                                               Next
+                                               screen.Close()
+                                               Application.DoEvents()
+                                           End Sub, behindCheck:=True)
+            Assert.Empty(job.Errors)
+            Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonCode = 'B64'")))
+            Assert.NotEqual(deletedID, CInt(Db.Scalar("SELECT BumonNaibuID FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonCode = 'B63' AND KyotsuhiBumon = '6'")))
+        Finally
+            Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonCode IN ('B63', 'B64')")
+            Db.Exec("DELETE FROM M_ZaiHistoryMaster WHERE JimushoID = '0001' AND NaibuID = 1 AND Code IN ('B63', 'B64') AND MasterKbn = '5'")
+        End Try
+    End Sub
+
     ''' <summary>Writes the project (and, with figures, its budget and April purchase), runs the body, removes them and what the jobs stored.</summary>
     Private Shared Sub WithProject(withFigures As Boolean, body As Action)
         Dim balances As Integer = CInt(Db.Scalar("SELECT COUNT(*) FROM M_ZaiKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1"))
