@@ -87,14 +87,15 @@ Public Class ZaiFwTekiyoRensoLogic
                 ds.Tables("M_ZaiTekiyoRenso").Rows.Add(dr)
             Next
 
-            ' Both filters are restored before AcceptChanges, which marks every row Unchanged
-            ' ahead of UpdateInfo. A later call sends only changes made after this one, even
-            ' if this update throws.
+            ' Both filters are restored, and AcceptChanges marks every row Unchanged only
+            ' after UpdateInfo succeeds. If the update throws, the caller's data still shows
+            ' these rows as modified, so a later call sends them again.
             .DefaultView.RowStateFilter = DataViewRowState.CurrentRows
             .DefaultView.RowFilter = filter
-            ZaiTekiyoRensoDS.AcceptChanges()
         End With
-        Return ZaiTekiyoRensoDac.UpdateInfo(ds)
+        Dim result As Integer = ZaiTekiyoRensoDac.UpdateInfo(ds)
+        ZaiTekiyoRensoDS.AcceptChanges()
+        Return result
 
     End Function
 #End Region
