@@ -91,6 +91,30 @@ Namespace BusinessLogic
             Assert.Equal(180D, row("Zandaka13KessanNashi"))
         End Sub
 
+        ''' <summary>A department's entered balance gives the month's movement without settlement entries from its own balances, and the later ones.</summary>
+        <Fact>
+        Public Sub EnteredDepartmentBalanceGivesItsOwnMovementWithoutSettlement()
+            Dim ds As New CZaiBumonZandakaData()
+            Dim row = ds.C_ZaiBumonZandaka.NewC_ZaiBumonZandakaRow()
+            For Each col As DataColumn In ds.C_ZaiBumonZandaka.Columns
+                If col.DataType Is GetType(Decimal) Then row(col) = 0D
+            Next
+            row("BumonNaibuID") = 1
+            row("KamokuNaibuID") = 1
+            row("KariKashiKbn") = "0"
+            row("Zandaka3") = 650D
+            row("Zandaka4") = 900D
+            row("Zandaka3KessanNashi") = 600D
+            row("Zandaka4KessanNashi") = 700D
+            ds.C_ZaiBumonZandaka.AddC_ZaiBumonZandakaRow(row)
+
+            Call New ZaiMsZandakaKeiLogic().BumonZandakaToHasseiCalc(New UserContextData(), ds, 1, 1, 4)
+
+            Assert.Equal(250D, row("HasseiGaku4"))
+            Assert.Equal(100D, row("HasseiGaku4KessanNashi"))
+            Assert.Equal(700D, row("Zandaka13KessanNashi"))
+        End Sub
+
     End Class
 
 End Namespace
