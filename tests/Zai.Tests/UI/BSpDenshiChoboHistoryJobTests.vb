@@ -44,4 +44,34 @@ Public Class BSpDenshiChoboHistoryJobTests
         Assert.Contains("2,300", text)
     End Sub
 
+    ''' <summary>
+    ''' A voucher added and deleted, then another whose history begins with a correction: the second prints as a
+    ''' correction, not as a restore of the first one's delete.
+    ''' </summary>
+    <Fact>
+    Public Sub ACorrectionAfterAnotherVouchersDeleteIsNoRestore()
+        Dim job As New BMenuJob(Function(f) False)
+        Dim history As String = "INSERT INTO M_ZaiHistory (JimushoID, NaibuID, SerialNumber, Renban, ActionKbn, UserID, TimeStampDate, LastUpdateTime, ActionKinoKbn, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku, Tekiyo) " &
+                                "VALUES ('0001', 1, @p0, @p1, @p2, 'zai01', @p3, @p3, '00', @p4, '0', @p5, @p6, 7, 2300, 1, 2300, 2300, N'履歴手数料')"
+        Dim reports As String()
+        Try
+            Db.Exec(history, SerialNumber + 1, 1, "0", New Date(2026, 4, 23, 9, 0, 0), 0, 24, New Date(2026, 4, 23))
+            Db.Exec(history, SerialNumber + 1, 2, "2", New Date(2026, 4, 23, 10, 0, 0), 1, 24, New Date(2026, 4, 23))
+            Db.Exec(history, SerialNumber + 2, 1, "1", New Date(2026, 4, 24, 9, 0, 0), 0, 25, New Date(2026, 4, 24))
+            reports = Printed.Reports("ZaiSpDenshiChoboHistoryOutputEdit",
+                Sub() job.Run("mnuSpDenshiChoboHistoryOutput", Sub(screen)
+                                                                   DirectCast(screen.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                                                   DirectCast(screen.Controls.Find("uclToOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                                                   DirectCast(screen.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                                                   BMenuJob.Press(screen, 9)
+                                                               End Sub, behindCheck:=True))
+        Finally
+            Db.Exec("DELETE FROM M_ZaiHistory WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (@p0, @p1)", SerialNumber + 1, SerialNumber + 2)
+        End Try
+        Assert.Empty(job.Errors)
+        Dim text As String = Assert.Single(reports)
+        Assert.Contains("訂正", text)
+        Assert.DoesNotContain("削除戻し", text)
+    End Sub
+
 End Class
