@@ -54,6 +54,33 @@ Public Class J06KbJobTests
     End Sub
 
     ''' <summary>
+    ''' 06-31: 741 typed into 科目コード takes the cursor to its row; on its previous-term cell F8 (列複写) copies the column
+    ''' from its left neighbour and the cursor moves one column right on the same row (before: up to the first row).
+    ''' </summary>
+    <Fact>
+    Public Sub ColumnCopyKeepsTheCursorOnItsRow()
+        Dim cursorAt As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Try
+            job.Run("mnuKbKoteihiHiritsuInput", Sub(screen)
+                                                     Dim sheet = DirectCast(screen.Controls.Find("dgdKoteihiHiritsuInfo", True).Single(), JalnorexMultiRowSheetEx)
+                                                     J02SwJobTests.TypeInto(screen.Controls.Find("uclAtamadashiKamokuCode", True).Single(), "741")
+                                                     screen.Controls.Find("optCursorIdoSettei0", True).Single().Focus()
+                                                     Application.DoEvents()
+                                                     ' a click on the row's previous-term cell
+                                                     BMenuJob.Click(sheet, 3, sheet.ActivePosition.MRow)
+                                                     BMenuJob.Press(screen, 8)
+                                                     Dim at = sheet.ActivePosition
+                                                     cursorAt = sheet(at.MRow, 0, 0).Text & " column " & at.Column
+                                                 End Sub)
+        Finally
+            Db.Exec("UPDATE M_ZaiKoteihiHiritsu SET KoteihiHiritsu = 0 WHERE JimushoID = '0001' AND NaibuID = 1")
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("741 column 4", cursorAt)
+    End Sub
+
+    ''' <summary>
     ''' 06-31 with a salary of July (7/25 給料手当 721 / 普通預金 131, 25,000): 721 typed into 科目コード takes the cursor to
     ''' its row, 100 typed there and 確認 save it; 06-51 比較損益分岐点図, July and F9, F10, PDF and F9 print the salary as
     ''' 固定費, of the month and cumulative (721 was not listed: 給料手当 counted as wholly variable, 固定費 0).
