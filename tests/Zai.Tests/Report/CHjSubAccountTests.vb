@@ -125,6 +125,27 @@ Public Class CHjSubAccountTests
     End Sub
 
     ''' <summary>
+    ''' mnuHjRengetsuOutput, 範囲指定 from 1 to 1 with the sub-account 2 listed to leave out (outside the range): F9 is
+    ''' refused with the sub-account range's message (before: the account range's).
+    ''' </summary>
+    <Fact>
+    Public Sub RengetsuRefusesAListedSubAccountOutsideTheRangeWithItsMessage()
+        WithSubAccountVoucher(Sub(context)
+                                  Dim job As New BMenuJob(Function(f) False)
+                                  job.Run("mnuHjRengetsuOutput", Sub(frm)
+                                                                     frm.Controls.Find("uclOutputKamokuCode", True).Single().Text = CStr(Urikake)
+                                                                     DirectCast(frm.Controls.Find("optOutputHojo1", True).Single(), RadioButton).Checked = True
+                                                                     frm.Controls.Find("uclFromHojoCode", True).Single().Text = "1"
+                                                                     frm.Controls.Find("uclToHojoCode", True).Single().Text = "1"
+                                                                     frm.Controls.Find("uclHojoCode1", True).Single().Text = "2"
+                                                                     BMenuJob.Press(frm, 9)
+                                                                 End Sub)
+                                  Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+                                  Assert.Contains(job.Messages, Function(m) m.Contains("補助科目の範囲指定が正しくありません"))
+                              End Sub)
+    End Sub
+
+    ''' <summary>
     ''' mnuHjShukeiOutput (all accounts, up to March): PDF, F9; the report carries the sub-account's line with the
     ''' voucher's 54,321.
     ''' </summary>
