@@ -1203,6 +1203,9 @@ Public Class ZaiGtHokokushikiShisanhyoOutputEditControl_exl
         'データがない
         If Me.shisanhyoHakushiA4MeisaiRow3.Length = 0 Then
             xls.ColumnClear(0, 18)
+            If Me.shisanhyoHakushiA4MeisaiRow1.Length = 0 AndAlso Me.shisanhyoHakushiA4MeisaiRow2.Length = 0 Then
+                xls.Cell("B" & Me.shisanhyoHakushiA4MeisaiRow3.Length + 5).Value = Me.shisanhyoHakushiA4HeaderRow.Fusen
+            End If
         End If
 
         If Me.shisanhyoHakushiA4MeisaiRow4.Length = 0 Then
