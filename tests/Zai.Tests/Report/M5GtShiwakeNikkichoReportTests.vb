@@ -72,6 +72,59 @@ Public Class M5GtShiwakeNikkichoReportTests
         Assert.Matches(New Regex(" Text KashiKanjoKamokuName8\(6\): 計3\r?$", RegexOptions.Multiline), text)
     End Sub
 
+    ''' <summary>
+    ''' With the electronic ledger on (DenshiChoboShiyoKbn), a header whose 37th entry leaves no room for its four total rows
+    ''' moves them to a new page, and that page heads its slip columns the electronic-ledger way as the first one does.
+    ''' </summary>
+    <Fact>
+    Public Sub TotalsPageKeepsTheElectronicLedgerHeadings()
+        Dim context = Program.CreateMenu().UserContext
+        Dim style As ZaiOutputStyleData = New Jalnorex.Ixvorio.Zai.Fw2.UI.ServiceGateway.ZaiFw2OutputStyleLogicGW().GetData(context)
+        style.M_ZaiOutputStyle(0).NikkiChangePageMonthlyKbn = False
+
+        Dim header As New CZaiShiwakeNikkichoHeaderData()
+        Dim h = header.C_ZaiGtShiwakeNikkichoHeader.NewC_ZaiGtShiwakeNikkichoHeaderRow()
+        h.KomonsakiCode1 = "1001"
+        h.KomonsakiName1 = "日記帳商事"
+        h.KomonsakiCode2 = String.Empty
+        h.KomonsakiName2 = String.Empty
+        h.Nen = 8
+        h.Tsuki = 4
+        h.Tsukisu = 1
+        header.C_ZaiGtShiwakeNikkichoHeader.AddC_ZaiGtShiwakeNikkichoHeaderRow(h)
+
+        Dim meisai As New CZaiShiwakeNikkichoMeisaiData()
+        For n As Integer = 1 To 37
+            AddEntry(meisai, n, 111, "現金", 411, "売上高", 1000D, "現金売上")
+        Next
+
+        Dim gokei As New CZaiShiwakeNikkichoGokeiData()
+        For k As Integer = 0 To 3
+            Dim g = gokei.C_ZaiGtShiwakeNikkichoGokei.NewC_ZaiGtShiwakeNikkichoGokeiRow()
+            g.Title = If(k = 0, "合計", String.Empty)
+            g.GokeiName = "計" & k.ToString()
+            g.Gokei = If(k = 0, 37000D, 0D)
+            g.HojyoMaisu = 0
+            gokei.C_ZaiGtShiwakeNikkichoGokei.AddC_ZaiGtShiwakeNikkichoGokeiRow(g)
+        Next
+
+        Dim data As New ZaiGtShiwakeNikkichoOutputResultData()
+        data.OutputStyleDs = style
+        data.OutputDataFlg = True
+        data.DenshiChoboShiyoKbn = True
+        data.ShiwakeNikkichoHeaderDs = {header}
+        data.ShiwakeNikkichoMeisaiDs = {meisai}
+        data.ShiwakeNikkichoGokeiDs = {gokei}
+
+        Dim text As String = ReportPdfText.Print(context, "ZaiGtShiwakeNikkichoOutputEdit", data)
+        Assert.Contains("=== Page 2 / 2 ", text)
+        Dim secondPage As String = text.Substring(text.IndexOf("=== Page 2 / 2 "))
+        Assert.Matches(New Regex(" Text Kingaku\(1\): +37,000\r?$", RegexOptions.Multiline), secondPage)
+        Assert.Matches(New Regex(" Visible lblDenNumber1_c3: False\r?$", RegexOptions.Multiline), secondPage)
+        Assert.Matches(New Regex(" Visible lblDenNumber2_c3: True\r?$", RegexOptions.Multiline), secondPage)
+        Assert.Matches(New Regex(" Visible lblIchirenNumber_c3: True\r?$", RegexOptions.Multiline), secondPage)
+    End Sub
+
     Private Shared Sub AddEntry(ByVal meisai As CZaiShiwakeNikkichoMeisaiData, ByVal number As Integer, ByVal kariCode As Integer, ByVal kariName As String,
                                 ByVal kashiCode As Integer, ByVal kashiName As String, ByVal amount As Decimal, ByVal tekiyo As String)
         Dim r = meisai.C_ZaiShiwakeNikkichoMeisai.NewC_ZaiShiwakeNikkichoMeisaiRow()
