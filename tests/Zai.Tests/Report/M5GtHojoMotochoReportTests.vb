@@ -82,4 +82,49 @@ Public Class M5GtHojoMotochoReportTests
         Assert.Matches(New Regex(" Text Zandaka\(1\): +130,000\r?$", RegexOptions.Multiline), text)
     End Sub
 
+    ''' <summary>
+    ''' The sub-ledger totals (063 ZaiGtHojoMotochoGokeiOutputEdit) on preprinted B5 paper (MotoPaperKbn 3): the page header
+    ''' carries the counter-account and description fields the logic fills with asterisks for kinds 1 and 3, as on A4.
+    ''' </summary>
+    <Fact>
+    Public Sub TotalsOnPreprintedB5CarryTheCounterAccountHeader()
+        Dim context = Program.CreateMenu().UserContext
+        Dim style As ZaiOutputStyleData = New Jalnorex.Ixvorio.Zai.Fw2.UI.ServiceGateway.ZaiFw2OutputStyleLogicGW().GetData(context)
+        Dim s = style.M_ZaiOutputStyle(0)
+        s.MotoPaperKbn = "3"
+        s.MotoDenpyoNumberKbn = True
+        s.MotoKamokuIndexKbn = False
+        s.ShosaiFugoKbn = "1"
+
+        Dim data As New ZaiGtHojoMotochoOutputResultData()
+        data.OutputStyleDs = style
+        data.OutputDataFlg = True
+        data.HojoMotochoMeisaiResultDs.OutputDataFlg = False
+        Dim gokei = data.HojoMotochoGokeiResultDs
+        gokei.OutputDataFlg = True
+        gokei.HojoMotochoHeaderDs = New CZaiHojoMotochoGokeiHeaderData()
+        gokei.HojoMotochoMeisaiDs = New CZaiHojoMotochoGokeiMeisaiData()
+        gokei.HojoMotochoHeaderDs.C_ZaiHojoMotochoGokeiHeader.AddC_ZaiHojoMotochoGokeiHeaderRow(
+            "補助元帳合計", "1001", "補助商事", 131, "普通預金", 1, 8, "＊＊＊＊＊＊＊＊＊＊", "＊＊＊＊＊＊＊＊", 1)
+        Dim r = gokei.HojoMotochoMeisaiDs.C_ZaiHojoMotochoGokeiMeisai.NewC_ZaiHojoMotochoGokeiMeisaiRow()
+        r.TotalPage = 1
+        r.Row = 1
+        r.Tsukihi = " 4. 5"
+        r.HojoCode = "001"
+        r.HojoHyojiName = "第一銀行"
+        r.Tekiyo = String.Empty
+        r.Zenzan = 100000D
+        r.KariKingaku = 30000D
+        r.KashiKingaku = 0D
+        r.Zandaka = 130000D
+        r.AnMatchKbn = String.Empty
+        gokei.HojoMotochoMeisaiDs.C_ZaiHojoMotochoGokeiMeisai.AddC_ZaiHojoMotochoGokeiMeisaiRow(r)
+
+        Dim text As String = ReportPdfText.Print(context, "ZaiGtHojoMotochoOutputEditControl", data)
+        Assert.Contains("Form ZaiGtHojoMotochoGokeiB5OutputEdit:", text)
+        Assert.Matches(New Regex(" Text HojoKamokuName\(1\): 第一銀行\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" Text AiteKamoku: ＊＊＊＊＊＊＊＊＊＊\r?$", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" Text Tekiyo: ＊＊＊＊＊＊＊＊\r?$", RegexOptions.Multiline), text)
+    End Sub
+
 End Class
