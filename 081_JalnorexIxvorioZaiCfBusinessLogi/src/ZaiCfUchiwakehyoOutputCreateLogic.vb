@@ -145,7 +145,9 @@ Public Class ZaiCfUchiwakehyoOutputCreateLogic
             ' MakeCfKamokuInyoSetteiMeisai has already seen yen amounts, and a 500 yen detail
             ' row stays in the report but shows 0.
             For i As Integer = 0 To meisaiData.C_ZaiCFUchiwakehyoOutputMeisai.Rows.Count - 1
-                meisaiData.C_ZaiCFUchiwakehyoOutputMeisai(i).Kingaku = Math.RoundDownAfterPoint(meisaiData.C_ZaiCFUchiwakehyoOutputMeisai(i).Kingaku / 1000, 0)
+                If Not meisaiData.C_ZaiCFUchiwakehyoOutputMeisai(i).IsKingakuNull Then
+                    meisaiData.C_ZaiCFUchiwakehyoOutputMeisai(i).Kingaku = Math.RoundDownAfterPoint(meisaiData.C_ZaiCFUchiwakehyoOutputMeisai(i).Kingaku / 1000, 0)
+                End If
             Next
         End If
         ' 2008/07/11 対応 ADD END
@@ -485,7 +487,7 @@ Public Class ZaiCfUchiwakehyoOutputCreateLogic
                         currentRow.NHojoCode = HojoCode
                         currentRow.NHojoName = HojoName
 
-                        If HojoCode Is DBNull.Value OrElse HojoName Is DBNull.Value Then
+                        If hojoKamokuRowData Is Nothing OrElse hojoKamokuRowData.Length = 0 Then
                             isNotFoundFlg = True
                         End If
                     End If
