@@ -442,7 +442,7 @@ ADD_ZaiCFZaimuZandakaData:
                 Dim coreData() As ZaiCFChoseiKamokuInyoSetteiData.M_ZaiCFChoseiKamokuInyoSetteiRow = CType(choseiData.M_ZaiCFChoseiKamokuInyoSettei.Select("JimushoID = '" & choseiData.M_ZaiCFChoseiKamokuInyoSettei(i).JimushoID & "' AND NaibuID = " & choseiData.M_ZaiCFChoseiKamokuInyoSettei(i).NaibuID & " AND ChoseiInputKbn = " & choseiData.M_ZaiCFChoseiKamokuInyoSettei(i).ChoseiInputKbn & " AND ChoseiKamokuNaibuID = " & choseiData.M_ZaiCFChoseiKamokuInyoSettei(i).ChoseiKamokuNaibuID & " AND ShosaiChoseiInputKbn is Null " & " AND ShikibetsuKamokuNaibuID = " & choseiData.M_ZaiCFChoseiKamokuInyoSettei(i).ShikibetsuKamokuNaibuID), ZaiCFChoseiKamokuInyoSetteiData.M_ZaiCFChoseiKamokuInyoSetteiRow())
 
                 If coreData.Length = 1 Then '同一キーで一つ
-                    choseiDac.UpdateInfoCFChoseiHojoNaibuIDNull(choseiData.M_ZaiCFChoseiKamokuInyoSettei(0), Nothing, Nothing, 0, "")
+                    choseiDac.UpdateInfoCFChoseiHojoNaibuIDNull(choseiData.M_ZaiCFChoseiKamokuInyoSettei(i), Nothing, Nothing, 0, "")
                 Else
                     ' Every row after the first with the same key is deleted by its Renban.
                     ' Advancing i skips the rows just deleted, so each key group is handled once.
@@ -453,7 +453,7 @@ ADD_ZaiCFZaimuZandakaData:
                         i = i + 1
                     Next
                     '複数キーでデータを一つにする時の内容入れ込み
-                    choseiDac.UpdateInfoCFChoseiHojoNaibuIDNull(choseiData.M_ZaiCFChoseiKamokuInyoSettei(0), Nothing, Nothing, 0, "")
+                    choseiDac.UpdateInfoCFChoseiHojoNaibuIDNull(coreData(0), Nothing, Nothing, 0, "")
                 End If
             Next
         End If
@@ -467,7 +467,7 @@ ADD_ZaiCFZaimuZandakaData:
                 Dim coreData() As ZaiCFKamokuInyoSetteiData.M_ZaiCFKamokuInyoSetteiRow = CType(kamokuData.M_ZaiCFKamokuInyoSettei.Select("JimushoID = '" & kamokuData.M_ZaiCFKamokuInyoSettei(i).JimushoID & "' AND NaibuID = " & kamokuData.M_ZaiCFKamokuInyoSettei(i).NaibuID & " AND cfKamokuNaibuID = " & kamokuData.M_ZaiCFKamokuInyoSettei(i).CFKamokuNaibuID & " AND ShikibetsuKamokuKbn = " & kamokuData.M_ZaiCFKamokuInyoSettei(i).ShikibetsuKamokuKbn & " AND ChoseiInputKbn is Null " & " AND ShikibetsuKamokuNaibuID = " & kamokuData.M_ZaiCFKamokuInyoSettei(i).ShikibetsuKamokuNaibuID), ZaiCFKamokuInyoSetteiData.M_ZaiCFKamokuInyoSetteiRow())
 
                 If coreData.Length = 1 Then  '同一キーで一つ
-                    kamokuDac.UpdateInfoCFKamokuHojoNaibuIDNull(kamokuData.M_ZaiCFKamokuInyoSettei(0), Nothing, Nothing, 0, "")
+                    kamokuDac.UpdateInfoCFKamokuHojoNaibuIDNull(kamokuData.M_ZaiCFKamokuInyoSettei(i), Nothing, Nothing, 0, "")
                 Else
                     ' As above, i is advanced once per deleted duplicate so the loop moves past
                     ' the whole key group.
@@ -517,16 +517,24 @@ ADD_ZaiCFZaimuZandakaData:
 
         Dim daccon As New Connection
         Dim sqlcon As SqlClient.SqlConnection
-        Dim sqltransaction As SqlClient.SqlTransaction
+        Dim sqltransaction As SqlClient.SqlTransaction = Nothing
         sqlcon = Connection.Create("Pap05DB")
-        sqlcon.Open()
-        sqltransaction = sqlcon.BeginTransaction()
-        '全削除,取得している範囲データの再度挿入
-        Dim cfDac As New ZaiCfCfZaimuZandakaDac
-        cfDac.DeleteInsertData(userContext, TargetData)
+        Try
+            sqlcon.Open()
+            sqltransaction = sqlcon.BeginTransaction()
+            '全削除,取得している範囲データの再度挿入
+            Dim cfDac As New ZaiCfCfZaimuZandakaDac
+            cfDac.DeleteInsertData(userContext, TargetData)
 
-        sqltransaction.Commit()
-        sqlcon.Close()
+            sqltransaction.Commit()
+        Catch
+            If sqltransaction IsNot Nothing Then
+                sqltransaction.Rollback()
+            End If
+            Throw
+        Finally
+            sqlcon.Close()
+        End Try
 
     End Function
 
