@@ -131,11 +131,11 @@ Partial Public Class frmZaiSwNikkichoInput
                 changeColor = dgdNikkiChoList(listRowNo, "Key9").BackColor
                 If Not seikyuKbnInfoDebit Is Nothing Then
                     If seikyuKbnInfoDebit.ControlKbn = "1" Then
-                        changeColor = System.Drawing.Color.FromArgb(CType(&HFFFF00, Integer))
+                        changeColor = System.Drawing.Color.FromArgb(CType(&HFFFFFF00, Integer))
                     ElseIf seikyuKbnInfoDebit.ControlKbn = "2" Then
-                        changeColor = System.Drawing.Color.FromArgb(CType(&HFF8C00, Integer))
+                        changeColor = System.Drawing.Color.FromArgb(CType(&HFFFF8C00, Integer))
                     ElseIf seikyuKbnInfoDebit.ControlKbn = "3" Then
-                        changeColor = System.Drawing.Color.FromArgb(CType(&H9ACD32, Integer))
+                        changeColor = System.Drawing.Color.FromArgb(CType(&HFF9ACD32, Integer))
                     End If
                 End If
                 ' Debit invoice colour goes to cell (6,1) and credit colour to cell (9,1).
@@ -145,11 +145,11 @@ Partial Public Class frmZaiSwNikkichoInput
                 changeColor = dgdNikkiChoList(listRowNo, "Key15").BackColor
                 If Not seikyuKbnInfoCredit Is Nothing Then
                     If seikyuKbnInfoCredit.ControlKbn = "1" Then
-                        changeColor = System.Drawing.Color.FromArgb(CType(&HFFFF00, Integer))
+                        changeColor = System.Drawing.Color.FromArgb(CType(&HFFFFFF00, Integer))
                     ElseIf seikyuKbnInfoCredit.ControlKbn = "2" Then
-                        changeColor = System.Drawing.Color.FromArgb(CType(&HFF8C00, Integer))
+                        changeColor = System.Drawing.Color.FromArgb(CType(&HFFFF8C00, Integer))
                     ElseIf seikyuKbnInfoCredit.ControlKbn = "3" Then
-                        changeColor = System.Drawing.Color.FromArgb(CType(&H9ACD32, Integer))
+                        changeColor = System.Drawing.Color.FromArgb(CType(&HFF9ACD32, Integer))
                     End If
                 End If
                 dgdNikkiChoList.Controller.SetCellBackColor(New MPosition(listRowNo, 9, 1), changeColor)
