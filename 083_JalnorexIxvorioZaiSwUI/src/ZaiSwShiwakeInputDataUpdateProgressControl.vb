@@ -12,8 +12,16 @@ Friend Class ZaiSwShiwakeInputDataUpdateProgressControl
 
     ' このコードは、破棄可能パターンを正しく実装できるように Visual Basic によって追加されました。
     Protected Overridable Sub Dispose(ByVal disposing As Boolean)
-        ' No resources are released here; only the flag is set.
+        ' Closes the progress form if Close was not called, and releases the wait handle.
         If Not Me.disposedValue Then
+            If disposing Then
+                If Not closeCalled Then
+                    Close()
+                End If
+                If startEvent IsNot Nothing Then
+                    startEvent.Close()
+                End If
+            End If
         End If
         Me.disposedValue = True
     End Sub
@@ -50,6 +58,8 @@ Friend Class ZaiSwShiwakeInputDataUpdateProgressControl
 
     Private startEvent As ManualResetEvent
 
+    Private closeCalled As Boolean
+
     ''' <summary>
     ''' スレッド
     ''' </summary>
@@ -82,9 +92,8 @@ Friend Class ZaiSwShiwakeInputDataUpdateProgressControl
     ''' <remarks></remarks>
     Friend Property Minimum() As Integer
         Get
-            ' Only valid after Show; form is Nothing before that, and the getter does not fall
-            ' back to _minimum.
-            Return form.Minimum
+            ' Returns the cached value, which is also valid before Show and after Dispose.
+            Return _minimum
         End Get
         Set(ByVal value As Integer)
             ' The value is kept so that Run can apply it when the form is created. Setting it
@@ -103,7 +112,7 @@ Friend Class ZaiSwShiwakeInputDataUpdateProgressControl
     ''' <remarks></remarks>
     Friend Property Maximum() As Integer
         Get
-            Return form.Maximum
+            Return _maximum
         End Get
         Set(ByVal value As Integer)
             _maximum = value
@@ -120,7 +129,7 @@ Friend Class ZaiSwShiwakeInputDataUpdateProgressControl
     ''' <remarks></remarks>
     Friend Property Value() As Integer
         Get
-            Return form.Value
+            Return _value
         End Get
         Set(ByVal value As Integer)
             _value = value
@@ -193,13 +202,14 @@ Friend Class ZaiSwShiwakeInputDataUpdateProgressControl
         End If
 
         ' フォーム表示
-        form.ShowDialog()
+        Dim f As frmDataUpdateProgress = form
+        f.ShowDialog()
 
         ' フォームが開放されていない場合
-        If (Not form Is Nothing) AndAlso (Not form.IsDisposed) Then
+        If (Not f Is Nothing) AndAlso (Not f.IsDisposed) Then
             ' Skipped when the Closed handler has already disposed the form.
-            RemoveHandler form.Activated, AddressOf form_Activated
-            form.Dispose()
+            RemoveHandler f.Activated, AddressOf form_Activated
+            f.Dispose()
         End If
         ' スレッド終了
         Application.ExitThread()
@@ -226,6 +236,7 @@ Friend Class ZaiSwShiwakeInputDataUpdateProgressControl
         If form.IsDisposed Then Exit Sub
 
         ' プログレスバーを消す
+        closeCalled = True
         form.BeforeClose()
     End Sub
 
