@@ -92,7 +92,7 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
             Dim currentKariSeikyuKbnData As ZaiFwSeikyuKbnData = (From data In SeikyuKbnData Where data.SeikyuKbn = uclKariSeikyuKbn.DBValue).FirstOrDefault()
             ' Only when captured data exists and its Remarks differ from the category now
             ' selected is the value rewritten and the highlight reset.
-            If (Not validKariSeikyuKbnData Is Nothing) AndAlso (currentKariSeikyuKbnData.Remarks <> validKariSeikyuKbnData.Remarks) Then
+            If (Not validKariSeikyuKbnData Is Nothing) AndAlso (Not currentKariSeikyuKbnData Is Nothing) AndAlso (currentKariSeikyuKbnData.Remarks <> validKariSeikyuKbnData.Remarks) Then
                 Me.uclKariSeikyuKbn.DBValue = currentKariSeikyuKbnData.SeikyuKbn
                 SetSeikyuKbnBackColor(Me.uclKariSeikyuKbn, "")
             End If
@@ -104,7 +104,7 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
             End If
         Else
             Dim currentKashiSeikyuKbnData As ZaiFwSeikyuKbnData = (From data In SeikyuKbnData Where data.SeikyuKbn = uclKashiSeikyuKbn.DBValue).FirstOrDefault()
-            If (Not validKashiSeikyuKbnData Is Nothing) AndAlso (currentKashiSeikyuKbnData.Remarks <> validKashiSeikyuKbnData.Remarks) Then
+            If (Not validKashiSeikyuKbnData Is Nothing) AndAlso (Not currentKashiSeikyuKbnData Is Nothing) AndAlso (currentKashiSeikyuKbnData.Remarks <> validKashiSeikyuKbnData.Remarks) Then
                 Me.uclKashiSeikyuKbn.DBValue = currentKashiSeikyuKbnData.SeikyuKbn
                 SetSeikyuKbnBackColor(Me.uclKashiSeikyuKbn, "")
             End If
