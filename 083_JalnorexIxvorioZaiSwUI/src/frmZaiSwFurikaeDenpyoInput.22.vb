@@ -231,7 +231,8 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
             Me.BasicInfoData.M_ZaiBasicInfo(0).ShohizeiGuideDispKbn = val
 
         ElseIf contName = txtKingaku.Name OrElse _
-               contName = uclTekiyo.Name Then
+               contName = uclTekiyo.Name OrElse _
+               contName = txtShohizeigaku.Name Then
 
             '摘要ガイド
             Me.BasicInfoData.M_ZaiBasicInfo(0).TekiyoGuideDispKbn = val
