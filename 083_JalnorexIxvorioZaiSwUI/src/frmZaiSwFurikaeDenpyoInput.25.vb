@@ -232,14 +232,15 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
             '変更後伝票日付から免税取引判定しておく
             isMenzei = ShohizeiSetting.GetShohizeiSetting(denpyoDate).IsMenzei
 
-            ' Only sides that were not deleted are taken back out. Because of the sign flip,
-            ' subtracting a deleted side would add its amount back instead.
-            If Not befRow.KariDeleteKbn Then
+            ' A side that was not deleted is taken back out. A deleted side is taken back out only
+            ' while the row keeps it deleted: the sign flip then cancels the flipped addition
+            ' below. A side being restored is not, as it was not in the total.
+            If Not befRow.KariDeleteKbn OrElse row.KariDeleteKbn Then
                 'いったん該当行を削除扱いにして引いておく
                 'CheckPoint:「KariDeleteKbn = False」はツール上で設定
                 RuikeiKingakuOperator(befRow, True, False, isBefMenzei)
             End If
-            If Not befRow.KashiDeleteKbn Then
+            If Not befRow.KashiDeleteKbn OrElse row.KashiDeleteKbn Then
                 'いったん該当行を削除扱いにして引いておく
                 'CheckPoint:「KashiDeleteKbn = False」はツール上で設定
                 RuikeiKingakuOperator(befRow, False, False, isBefMenzei)
@@ -306,14 +307,20 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
             '借方の税区分（デフォルト）
             Dim seikyuKbnK As ZaiFwSeikyuKbnData = If(SeikyuKbnData.Where(Function(d) d.SeikyuKbn = row.KariSeikyuKbn).FirstOrDefault, _
                     New ZaiFwSeikyuKbnData)
+            ' A single entry's credit side follows its debit category, as SetKashiFurikae does. A
+            ' credit line whose debit side is empty or another entry's follows its own.
+            Dim seikyuKbnS As ZaiFwSeikyuKbnData = seikyuKbnK
+            If Not isKarikata AndAlso (row.IsKariTanitsuUIKanriIDNull OrElse row.KariTanitsuUIKanriID <> row.KashiTanitsuUIKanriID) Then
+                seikyuKbnS = If(SeikyuKbnData.Where(Function(d) d.SeikyuKbn = row.KashiSeikyuKbn).FirstOrDefault, New ZaiFwSeikyuKbnData)
+            End If
 
             ' The empty branches fall through to the same-partner check below. Tax is added here
             ' only when the side does not omit the tax voucher and the control category is "2".
-            ' The control category is always looked up from the debit side's SeikyuKbn, and a
+            ' The control category is looked up as seikyuKbnS above, and a
             ' default object stands in when no match is found.
             If isKarikata AndAlso row.KariIsZeigakuDenpyoOmit Then
             ElseIf Not isKarikata AndAlso row.KashiIsZeigakuDenpyoOmit Then
-            ElseIf seikyuKbnK.ControlKbn <> "2" Then
+            ElseIf seikyuKbnS.ControlKbn <> "2" Then
             Else
                 If isKarikata Then
                     Me.KariTotalKingaku = Me.KariTotalKingaku + row.KariShohizeiKingaku * sign
@@ -437,7 +444,7 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
             End If
         End If
 
-        CalcRuikeiKingaku(row, befRow, If(befRowTannitsu IsNot Nothing, befRowTannitsu.DenpyoDate, Nothing))
+        CalcRuikeiKingaku(row, befRow, If(befRowTannitsu IsNot Nothing, befRowTannitsu.DenpyoDate, rowTannitsu.DenpyoDate))
 
     End Sub
 #End Region
