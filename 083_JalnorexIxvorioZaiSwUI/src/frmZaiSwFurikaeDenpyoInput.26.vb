@@ -62,7 +62,7 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
                (InputType = TorihikiType.FukugoKari AndAlso
                 zaiFurikaeRow.IsKashiTanitsuUIKanriIDNull) OrElse
                (InputType = TorihikiType.FukugoKashi AndAlso
-                Not zaiFurikaeRow.IsKariTanitsuUIKanriIDNull) Then
+                zaiFurikaeRow.IsKariTanitsuUIKanriIDNull) Then
                 zaiFurikaeRows =
                         CType(FurikaeData.C_ZaiFurikaeInfo.Select(
                             String.Format("{0} < MeisaiID", zaiFurikaeRow.MeisaiID, "MeisaiID ASC")), CZaiFurikaeInfoData.C_ZaiFurikaeInfoRow())
@@ -160,7 +160,7 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
                             If (InputType = TorihikiType.FukugoKari AndAlso
                                 tmpRow.IsKashiTanitsuUIKanriIDNull) OrElse
                                (InputType = TorihikiType.FukugoKashi AndAlso
-                                Not tmpRow.IsKariTanitsuUIKanriIDNull) Then
+                                tmpRow.IsKariTanitsuUIKanriIDNull) Then
                                 ' Removing the row from the table does not disturb the loop,
                                 ' because the loop walks the array returned by Select, not the
                                 ' table.
