@@ -347,11 +347,11 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
 
         fukugoKashi = NInt(FurikaeData.C_ZaiFurikaeInfo.Compute("MIN(MeisaiID)", filter))
 
-        ' A single row is chosen when no compound row follows it, or when it comes before at
-        ' least one of them.
+        ' A single row is chosen when no compound row follows it, or when it comes before
+        ' each of them.
         If 0 < tanitsu AndAlso _
             ((fukugoKari = 0 AndAlso fukugoKashi = 0) OrElse _
-            (tanitsu < fukugoKari OrElse tanitsu < fukugoKashi)) Then
+            ((fukugoKari = 0 OrElse tanitsu < fukugoKari) AndAlso (fukugoKashi = 0 OrElse tanitsu < fukugoKashi))) Then
             '単一が存在し、複合借方・貸方が存在いないか、単一の方が現在行のIndexに一番近い場合
 
             InputType = TorihikiType.Tanisu
