@@ -564,10 +564,10 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
                 Else
                     isForwardTabMove = True
                     isForwardTabMoveByEnter = True
-                End If
 
-                ' カーソルを次のコントロールへ自動遷移
-                Me.SelectNextControl(Me.uclKariSeikyuKbn, True, True, True, True)
+                    ' カーソルを次のコントロールへ自動遷移
+                    Me.SelectNextControl(Me.uclKariSeikyuKbn, True, True, True, True)
+                End If
 
             End If
         Catch ex As Exception
