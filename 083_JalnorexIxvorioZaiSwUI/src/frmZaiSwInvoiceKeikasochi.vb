@@ -171,14 +171,22 @@ Public Class frmZaiSwInvoiceKeikasochi
         Try
             ' Stopped first so the queue is drained once per burst of edits.
             updateTime.Stop()
+            Dim failed As Exception = Nothing
             While updateList.Count <> 0
                 ' The ID is removed only after processing, so a change raised meanwhile for the
                 ' same ID is not queued twice.
-                Call ShiwakeUpdate(updateList(0))
+                Try
+                    Call ShiwakeUpdate(updateList(0))
+                Catch ex As Exception
+                    failed = ex
+                End Try
                 SyncLock updateList
                     updateList.Remove(updateList(0))
                 End SyncLock
             End While
+            If failed IsNot Nothing Then
+                UIUtil.ShowErrorMessage("再計算時に例外が発生しました。", failed, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            End If
         Catch ex As Exception
 
         End Try
@@ -360,6 +368,7 @@ Public Class frmZaiSwInvoiceKeikasochi
         Dim beforeRow As CZaiTannitsuInfoData.C_ZaiTannitsuInfoRow = beforeShiwakeData.C_ZaiTannitsuInfo.FindByTanitsuUIKanriID(TanitsuUIKanriID)
         Dim currentRow As CZaiTannitsuInfoData.C_ZaiTannitsuInfoRow = resourceData.C_ZaiTannitsuInfo.FindByTanitsuUIKanriID(TanitsuUIKanriID)
         Dim isModify As Boolean = False
+        Dim zaiFwShouhizeiSetting = New ZaiShohizeiSetting(shiwakeInputBaseDataHolder.CmmKomonsakiInfo, shiwakeInputBaseDataHolder.BasicInfo, shiwakeInputBaseDataHolder.CmmKomonsakiEarlyShohizeiInfo)
         If Not beforeRow Is Nothing Then
             ' Only these columns trigger a recalculation. Other edits leave the totals and the
             ' snapshot unchanged.
@@ -368,7 +377,14 @@ Public Class frmZaiSwInvoiceKeikasochi
                                                  "Kingaku",
                                                 "DeleteKbn",
                                                 "KariZeiritsuKbn",
-                                                "KashiZeiritsuKbn"}
+                                                "KashiZeiritsuKbn",
+                                                "KariSeikyuKbn",
+                                                "KashiSeikyuKbn",
+                                                "KariKazeiKbn",
+                                                "KashiKazeiKbn",
+                                                "KariKamokuNaibuID",
+                                                "KashiKamokuNaibuID",
+                                                "DenpyoDate"}
                 If Not currentRow.Item(item).Equals(beforeRow.Item(item)) Then
                     isModify = True
                     Exit For
@@ -380,8 +396,10 @@ Public Class frmZaiSwInvoiceKeikasochi
 
                 ' Both sides of the old values are removed before the snapshot is overwritten.
                 ' Reversing this order would subtract the new values instead.
-                MenzeiShiireCompute(beforeRow, 1, 0, seikyuKbnData)
-                MenzeiShiireCompute(beforeRow, 0, 0, seikyuKbnData)
+                If beforeRow.DeleteKbn = False AndAlso zaiFwShouhizeiSetting.GetShohizeiSetting(beforeRow.DenpyoDate).IsMenzei = False Then
+                    MenzeiShiireCompute(beforeRow, 1, 0, seikyuKbnData)
+                    MenzeiShiireCompute(beforeRow, 0, 0, seikyuKbnData)
+                End If
                 beforeRow.ItemArray = currentRow.ItemArray
             End If
         Else
@@ -392,7 +410,7 @@ Public Class frmZaiSwInvoiceKeikasochi
             isModify = True
         End If
         ' Deleted entries are only subtracted, never re-added.
-        If isModify = True AndAlso (currentRow.DeleteKbn = False) Then
+        If isModify = True AndAlso (currentRow.DeleteKbn = False) AndAlso zaiFwShouhizeiSetting.GetShohizeiSetting(currentRow.DenpyoDate).IsMenzei = False Then
             'インボイス区分の取得
             Dim seikyuKbnData = seikyuKbnLogicGW.GetSeikyuKbn(UserContext, currentRow.DenpyoDate, True, True)
             MenzeiShiireCompute(currentRow, 1, 1, seikyuKbnData)
