@@ -312,7 +312,7 @@ Partial Public Class frmZaiSwMotochoHyojiShiji
                     Return False
                 Case 2
                     '末入力の項目があった場合
-                    hasInputCheck = tsukisuCalcLogicGW.HasTsukiInputCheck(Me.UserContext, CInt(myDataHolder.KiKbn), CType(txtFromSearchMonth.Value, Integer))
+                    hasInputCheck = tsukisuCalcLogicGW.HasTsukiInputCheck(Me.UserContext, CInt(myDataHolder.KiKbn), CType(txtToSearchMonth.Value, Integer))
                     If hasInputCheck = False Then
                         CloseProgress()
                         txtToSearchMonth.SetError()
@@ -339,7 +339,7 @@ Partial Public Class frmZaiSwMotochoHyojiShiji
                 txtToSearchDay.Focus()
                 Return False
             Else
-                txtFromSearchDay.ClearError()
+                txtToSearchDay.ClearError()
             End If
 
             ' 伝票番号　From, To大小チェック
