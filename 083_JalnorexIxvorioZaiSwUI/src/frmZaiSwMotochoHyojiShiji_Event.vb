@@ -707,8 +707,8 @@ Partial Public Class frmZaiSwMotochoHyojiShiji
 
                 kanjoKamoku = CType(uclKamokuHojoCode.GetSelectKamokuRow(), ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow)
 
-                '部門使用区分がTrueの場合
-                If kanjoKamoku.BumonShiyoKbn Then
+                '部門使用区分がTrueかつ基本情報の部門管理機能使用区分が「する」の場合
+                If kanjoKamoku.BumonShiyoKbn AndAlso BasicInfoData.M_ZaiBasicInfo(0).BumonKanriShiyoKbn Then
                     '▼▼▼ 部門入力チェック ▼▼▼
                     Me.uclBumon.Enabled = True
                     Me.uclBumonCode.Enabled = True
