@@ -412,7 +412,7 @@ Partial Public Class frmZaiSwMotochoInput
 
         'すべて非表示になっていたらクリア
         If denpyoNumberMode = 99 Then
-            If Not Me.CZaiMotochoResultData.C_ZaiMotochoResult.Any(Function(data) data.MotochoHyoujiFlg = False) Then
+            If Me.CZaiMotochoResultData.C_ZaiMotochoResult.Any(Function(data) data.MotochoHyoujiFlg = False) Then
                 For Each row2 As CZaiMotochoResultData.C_ZaiMotochoResultRow In Me.CZaiMotochoResultData.C_ZaiMotochoResult.Where(Function(data) data.MotochoHyoujiFlg = False).ToList
                     Me.CZaiMotochoResultData.C_ZaiMotochoResult.RemoveC_ZaiMotochoResultRow(row2)
 
@@ -506,8 +506,6 @@ Partial Public Class frmZaiSwMotochoInput
             'なければ最初から一つ目の仕訳を渡す
             If SelectedRowindex = -1 Then
                 SelectedRowindex = GetNextShiwakeIndex(-1, True)
-            Else '元の番号をのこす
-                SelectedRowindex = nextShiwakeIndex
             End If
         End If
 
