@@ -72,11 +72,13 @@ Partial Public Class frmZaiSwMotochoInput
                    .ThenByDescending(Function(row) row.InputSortNumber)
         ElseIf denpyoNumberMode = 9 Then
             candidateTannitsuList = candidateTannitsuList _
-                .Where(Function(row) row.DenpyoNumber <= currentRow.DenpyoNumber) _
+                .Where(Function(row) row.DenpyoNumber < currentRow.DenpyoNumber OrElse _
+                    (row.DenpyoNumber = currentRow.DenpyoNumber AndAlso row.InputSortNumber < currentRow.InputSortNumber)) _
                 .OrderBy(Function(row) row.DenpyoNumber) _
                 .ThenBy(Function(row) row.InputSortNumber) _
                 .Concat(candidateTannitsuList _
-                .Where(Function(row) row.DenpyoNumber > currentRow.DenpyoNumber) _
+                .Where(Function(row) row.DenpyoNumber > currentRow.DenpyoNumber OrElse _
+                    (row.DenpyoNumber = currentRow.DenpyoNumber AndAlso row.InputSortNumber >= currentRow.InputSortNumber)) _
                 .OrderByDescending(Function(row) row.DenpyoNumber) _
                 .ThenByDescending(Function(row) row.InputSortNumber))
         End If
@@ -117,6 +119,7 @@ Partial Public Class frmZaiSwMotochoInput
 
                 ' The conversion can yield several ledger rows. Each is copied by value into a
                 ' new row of the ledger table, because a DataRow can belong to only one table.
+                Dim afterCount As Integer = 0
                 For Each rowNewCZaiMotochoResultDataNew As CZaiMotochoResultData.C_ZaiMotochoResultRow In CZaiMotochoResultDataNew.C_ZaiMotochoResult.Rows
                     Dim rowNewMoto As CZaiMotochoResultData.C_ZaiMotochoResultRow = _
                         CZaiMotochoResultData.C_ZaiMotochoResult.NewC_ZaiMotochoResultRow
@@ -142,11 +145,12 @@ Partial Public Class frmZaiSwMotochoInput
                         End If
                     End If
                     CZaiMotochoResultData.C_ZaiMotochoResult.Rows.InsertAt _
-                         (rowNewMoto, If(motoCurrentIndex + Pos < 0, 0, motoCurrentIndex + Pos))
+                         (rowNewMoto, If(motoCurrentIndex + Pos + afterCount < 0, 0, motoCurrentIndex + Pos + afterCount))
                     ' After an insert before the current row, the current row has moved down
                     ' one place. Keeping the index on it makes the next Pos 0 row land after
                     ' this one, which keeps the order ascending.
-                    If Pos = 0 Then motoCurrentIndex += 1
+                    ' Rows of one entry placed after the current row follow each other in order.
+                    If Pos = 0 Then motoCurrentIndex += 1 Else afterCount += 1
                 Next rowNewCZaiMotochoResultDataNew
 
                 isUpdate = True
