@@ -141,13 +141,11 @@ Partial Public Class frmZaiSwMotochoInput
                 pQuery.Dispose()
                 pQuery = Nothing
 
-                ' The list is rebound with the filter applied first, so noDenpyo reflects what the
-                ' filter still shows.
                 ReBindShiwakeDenpyo(True) '仕訳リストを再表示
 
 
                 '削除の結果、仕訳表から表示すべき伝票が無くなった場合
-                Dim noDenpyo As Boolean = Not Me.CZaiMotochoResultData.C_ZaiMotochoResult.Any(Function(row) ShiwakeDataView.Cast(Of DataRowView)().Any(Function(view) view.Row Is row))
+                Dim noDenpyo As Boolean = Not Me.CZaiMotochoResultData.C_ZaiMotochoResult.Any
                 If noDenpyo Then
                     'FromToを指定していても削除完了時点では項目よる絞り込みは行わない
                     ReBindShiwakeDenpyo(False)
