@@ -262,8 +262,8 @@ Partial Public Class frmZaiSwNikkichoHyojiShiji
 
             'F5:色分表示指示のための修正
             If Not Me.IsUseShohizei Then
-                ' The F5 key is hidden when consumption tax is not used. The F5 handler itself
-                ' does not check F5Enabled.
+                ' The F5 key is hidden when consumption tax is not used. The F5 handler returns
+                ' at once when F5Enabled is off.
                 Me.uclBaseFunction.F5KeyText = String.Empty
                 Me.uclBaseFunction.F5Enabled = False
             End If
@@ -335,6 +335,8 @@ Partial Public Class frmZaiSwNikkichoHyojiShiji
     Private Sub uclBaseFunction_F5KeyDown() Handles uclBaseFunction.F5KeyDown
 
         Try
+            ' F5:色分表示指示が使用不可なら処理を抜ける
+            If Not Me.uclBaseFunction.F5Enabled Then Exit Sub
 
             ' All values are read back from the dialog inside the Using block, before it is
             ' disposed.
