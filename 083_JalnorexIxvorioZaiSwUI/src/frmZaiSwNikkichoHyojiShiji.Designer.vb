@@ -813,7 +813,7 @@ Partial Public Class frmZaiSwNikkichoHyojiShiji
         '
         'uclKeigenZeiBackColor
         '
-        Me.uclKeigenZeiBackColor.Location = New System.Drawing.Point(KessanTsuki, 64)
+        Me.uclKeigenZeiBackColor.Location = New System.Drawing.Point(13, 64)
         Me.uclKeigenZeiBackColor.Name = "uclKeigenZeiBackColor"
         Me.uclKeigenZeiBackColor.Size = New System.Drawing.Size(96, 20)
         Me.uclKeigenZeiBackColor.TabIndex = 6
@@ -822,7 +822,7 @@ Partial Public Class frmZaiSwNikkichoHyojiShiji
         '
         'uclKeigenZeiColorDisplayKbn
         '
-        Me.uclKeigenZeiColorDisplayKbn.Location = New System.Drawing.Point(KessanTsuki, 40)
+        Me.uclKeigenZeiColorDisplayKbn.Location = New System.Drawing.Point(13, 40)
         Me.uclKeigenZeiColorDisplayKbn.Name = "uclKeigenZeiColorDisplayKbn"
         Me.uclKeigenZeiColorDisplayKbn.Size = New System.Drawing.Size(96, 20)
         Me.uclKeigenZeiColorDisplayKbn.TabIndex = 6
