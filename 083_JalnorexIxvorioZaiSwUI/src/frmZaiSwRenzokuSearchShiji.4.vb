@@ -290,6 +290,8 @@ Partial Public Class frmZaiSwRenzokuSearchShiji
         Dim dtFrom As DateTime
         Dim tsukisuCalcLogicGW As New Fw.UI.ServiceGateway.ZaiFwTsukisuCalcLogicGW
         dtFrom = tsukisuCalcLogicGW.GetTsukiFromDate(Me.UserContext, Me.KiKbn, Me.FromTsuki)
+        Me.txtFromDenpyoMonth.Clear()
+        Me.txtFromDenpyoDay.Clear()
 
         '科目・補助項目区分From
         Me.uclKariKamokuHojoFrom.SetKamokuNaibuIDDBValue(-1)
