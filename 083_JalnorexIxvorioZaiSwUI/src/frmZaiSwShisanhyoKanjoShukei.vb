@@ -138,9 +138,14 @@ Public Class frmZaiSwShisanhyoKanjoShukei
     ''' <remarks></remarks>
     Private Sub btnReDisp_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnReDisp.Click
 
-        '再表示
-        GetData()
-        SetData()
+        Try
+            '再表示
+            GetData()
+            SetData()
+
+        Catch ex As Exception
+            UIUtil.ShowErrorMessage("再表示時に例外が発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+        End Try
 
     End Sub
 
