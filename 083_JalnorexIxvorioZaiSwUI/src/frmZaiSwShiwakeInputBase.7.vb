@@ -189,6 +189,7 @@ Partial Public Class frmZaiSwShiwakeInputBase
                     End If
                 Else
                     Me.uclBaseFunction.SF6KeyText = dispVal
+                    Me.uclBaseFunction.SF6Enabled = True
                 End If
             Case FunctionType.SF7Key
                 If dispVal.Equals(String.Empty) Then
