@@ -452,7 +452,7 @@ Partial Public Class frmZaiSwShiwakeInputBase
                 Me.pnlImage.Size = New Size(Me.pnlBaseArea.Height, Me.pnlBaseArea.Height)
                 Dim imageLeft As Integer = Me.pnlBaseArea.Left
                 If Me.BasicInfoData.M_ZaiBasicInfo(0).ImageDispPotision.Equals("1") Then
-                    imageLeft = Me.pnlBaseArea.Width - Me.pnlImage.Width
+                    imageLeft = Me.pnlBaseArea.Right - Me.pnlImage.Width
                 End If
                 Me.pnlImage.Location = New Point(imageLeft, Me.pnlBaseArea.Top)
                 Me.picImage.ImageFiles = imageFiles
