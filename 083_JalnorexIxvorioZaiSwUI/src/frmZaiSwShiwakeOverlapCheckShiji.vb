@@ -261,9 +261,8 @@ Public Class frmZaiSwShiwakeOverlapCheckShiji
                                             End If
 
                                             ' For example, 1234567 gives "金額:1,234,567円". With
-                                            ' the "#,###" format, a zero amount prints no digits
-                                            ' at all.
-                                            _OverLapName.AppendFormat("金額:{0:#,###}円", g.Kingaku)
+                                            ' the "#,##0" format, a zero amount prints "0".
+                                            _OverLapName.AppendFormat("金額:{0:#,##0}円", g.Kingaku)
 
                                             If chkKariKamoku.Checked Then
                                                 ' Any row with this ID supplies the code and name.
