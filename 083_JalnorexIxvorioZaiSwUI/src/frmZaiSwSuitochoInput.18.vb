@@ -521,11 +521,11 @@ Partial Public Class frmZaiSwSuitochoInput
                         If Not sdt Is Nothing Then
                             '入金、出金カラムの背景色を設定
                             If "1" = sdt.ControlKbn Then
-                                cellBackColor = Color.FromArgb(16776960)
+                                cellBackColor = Color.FromArgb(255, Color.FromArgb(16776960))
                             ElseIf "2" = sdt.ControlKbn Then
-                                cellBackColor = Color.FromArgb(16747520)
+                                cellBackColor = Color.FromArgb(255, Color.FromArgb(16747520))
                             ElseIf "3" = sdt.ControlKbn Then
-                                cellBackColor = Color.FromArgb(10145074)
+                                cellBackColor = Color.FromArgb(255, Color.FromArgb(10145074))
                             End If
                         End If
                         dgdShiwakeDenpyo(intRow, "Key15").BackColor = cellBackColor
