@@ -171,9 +171,9 @@ Partial Public Class frmZaiSwSuitochoInput
                 'TAB押下時(次へ)
             ElseIf keyData = Keys.Tab Then
 
+                isForwardTabMove = True
                 '次の項目にフォーカスを移す
                 Me.SelectNextControl(chkNaibuTorihikiKbn, True, True, True, True)
-                isForwardTabMove = True
 
                 'SHIFT TAB押下時(戻る)
             ElseIf keyData = (Keys.Shift + Keys.Tab) Then
