@@ -126,6 +126,7 @@ Partial Public Class frmZaiSwSuitochoInput
                 '前へのフォーカス移動制御フラグをOFFにする
                 isForwardTabMove = False
                 isForwardTabMoveByEnter = False
+                Exit Sub
             Else
                 '前へのフォーカス移動制御フラグをONにする
                 isForwardTabMove = True
