@@ -290,7 +290,9 @@ Partial Public Class frmZaiSwSuitochoInputSettei
             UIUtil.ShowErrorMessage("画面終了中に例外が発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
         Finally
             'Dispose
-            Me.InputSetteiResultData.Dispose()
+            If Me.InputSetteiResultData IsNot Nothing Then
+                Me.InputSetteiResultData.Dispose()
+            End If
         End Try
 
     End Sub
