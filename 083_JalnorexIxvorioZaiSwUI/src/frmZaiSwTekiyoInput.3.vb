@@ -21,7 +21,7 @@ Partial Public Class frmZaiSwTekiyoInput
 #Region " Event "
 
     '連想ラジオボタン変更イベント
-    Private Sub optTekiyoRensoKariKashiKbn_CheckedChanged(sender As Object, e As EventArgs) Handles optTekiyoCodeKariKashiKbn1.CheckedChanged, optTekiyoRensoKariKashiKbn0.CheckedChanged
+    Private Sub optTekiyoRensoKariKashiKbn_CheckedChanged(sender As Object, e As EventArgs) Handles optTekiyoRensoKariKashiKbn1.CheckedChanged, optTekiyoRensoKariKashiKbn0.CheckedChanged
 
         ' While a tax category is entered, the billing category's enabled state is left as it
         ' is.
