@@ -236,15 +236,14 @@ Partial Public Class frmZaiSwTekiyoInput
                         uclShohizeiKbn.Enabled = False
                         uclShohizeiKbn.SelectedIndex = uclShohizeiKbn.FindObject("0", -1, GrapeCity.Win.Input.TargetMember.Value)
                     Else
-                        ' AndAlso binds tighter than OrElse, so this reads as (linked destination
-                        ' and debit side and KamokuNaibuID1 is KariukeShohizeiNaibuID or
-                        ' KaribaraiShohizeiNaibuID) or (credit side and KamokuNaibuID2 is one of
-                        ' those two). The credit-side arm does not test the destination option.
+                        ' This reads as linked destination and ((debit side and KamokuNaibuID1 is
+                        ' KariukeShohizeiNaibuID or KaribaraiShohizeiNaibuID) or (credit side and
+                        ' KamokuNaibuID2 is one of those two)). Both arms test the destination option.
                         If optTekiyoEntrySaki0.Checked AndAlso _
-                            optTekiyoRensoKariKashiKbn0.Checked AndAlso _
+                            (optTekiyoRensoKariKashiKbn0.Checked AndAlso _
                             (KamokuNaibuID1 = KariukeShohizeiNaibuID OrElse KamokuNaibuID1 = KaribaraiShohizeiNaibuID) OrElse _
                            optTekiyoRensoKariKashiKbn1.Checked AndAlso _
-                            (KamokuNaibuID2 = KariukeShohizeiNaibuID OrElse KamokuNaibuID2 = KaribaraiShohizeiNaibuID) Then
+                            (KamokuNaibuID2 = KariukeShohizeiNaibuID OrElse KamokuNaibuID2 = KaribaraiShohizeiNaibuID)) Then
                             uclLabelShohizeiKbn.Enabled = True
                             uclShohizeiKbn.Enabled = True
                             uclShohizeiKbn.SelectedIndex = uclShohizeiKbn.FindObject("0", -1, GrapeCity.Win.Input.TargetMember.Value)
