@@ -242,7 +242,7 @@ Partial Public Class frmZaiSwTekiyoInput
             errInput.KazeiType = KomonsakiInfoData.M_CmmKomonsakiInfo(0).KazeiKbn
             ' DBNull was already ruled out above, so this converts a value that is present.
             errInput.KazeiKbn = NullReplace.NInt(kazeiKbn.DBValue)
-            If zeiritsuKbn.DBValue Is DBNull.Value Then
+            If inputKbn.DBValue Is DBNull.Value Then
                 '入力区分が未入力なら、摘要の消費税の課税区分設定をしない為、入力区分はなし扱いとする
                 errInput.InputKbn = "0"
             Else
@@ -254,7 +254,7 @@ Partial Public Class frmZaiSwTekiyoInput
             Else
                 errInput.ZeiritsuKbn = CStr(zeiritsuKbn.SelectedItem.Value)
             End If
-            If zeiritsuKbn.DBValue Is DBNull.Value Then
+            If seikyuKbn.DBValue Is DBNull.Value Then
                 '請求区分が未入力なら、摘要の消費税の課税区分設定をしない為、請求区分は国内扱いとする
                 errInput.SeikyuKbn = "2"
             Else
