@@ -636,6 +636,7 @@ Partial Public Class frmZaiSwVerify : Inherits Jalnorex.Ixvorio.Zai.Fw.UI.frmZai
             ' This is reached only when SetData returns without an exception.
             CloseProgress()
         Catch ex As Exception
+            CloseProgress()
             '例外の処理
             If CloseException(ex) Then
                 ' CloseException decides whether the form stays open. When it returns True the
