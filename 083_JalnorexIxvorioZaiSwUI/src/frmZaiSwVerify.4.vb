@@ -262,7 +262,7 @@ Partial Public Class frmZaiSwVerify
                         Exit Sub
                     End If
                 Case 8
-                    If txtPreKariKazeiKbn.GetSelectRow() Is Nothing Then
+                    If txtKariKazeiKbn.GetSelectRow() Is Nothing Then
                         '入力された消費税課税区分は登録されていません。
                         ShowMessage("Zai_Err_SyohizeiKazeiKbn")
                         txtKariKazeiKbn.Focus()
@@ -399,7 +399,7 @@ Partial Public Class frmZaiSwVerify
                         Exit Sub
                     End If
                 Case 15
-                    If txtPreKashiKazeiKbn.GetSelectRow() Is Nothing Then
+                    If txtKashiKazeiKbn.GetSelectRow() Is Nothing Then
                         '入力された消費税課税区分は登録されていません。
                         ShowMessage("Zai_Err_SyohizeiKazeiKbn")
                         txtKashiKazeiKbn.Focus()
