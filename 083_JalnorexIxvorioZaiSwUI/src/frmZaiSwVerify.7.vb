@@ -88,7 +88,7 @@ Partial Public Class frmZaiSwVerify
                 If e.Key.Equals(GrapeCity.Win.Input.ExitKeys.Down) Then
 
                     ' 前データの金額とOCR金額が不一致の場合
-                    If Not (txtPreKingaku.Value).Equals(txtKingaku.Value) Then
+                    If Not Object.Equals(txtPreKingaku.Value, txtKingaku.Value) Then
                         UIUtil.JalnorexBeep()
                         txtKingaku.SetError(msgTitle, msgContents)
                         txtKingaku.Focus()
