@@ -310,7 +310,7 @@ KAMOKU_CHANGED_END:
                 CalcShohizeigaku(False, False)
             End If
 
-            txtKingaku.Modified = False
+            txtShohizeigaku.Modified = False
 
         Catch ex As Exception
 
