@@ -624,6 +624,8 @@ Partial Public Class frmZaiSwZaimu2Input
 	Private Sub frmZaiSwZaimu2Input_SF8KeyDown() Handles Me.SF8KeyDown
 		Try
 
+			If Not uclBaseFunction.SF8Enabled Then Exit Sub
+
 			'最後に追加した仕訳でおこなわれる動作を行う。
 			ShowInputAreaByIndex(CurrentDenpyoIndex, True)
 
