@@ -668,11 +668,11 @@ Partial Public Class frmZaiSwZaimu2Input
                         Dim karikataBackColor As System.Drawing.Color = Nothing
                         If karikataSeikyuKbnData IsNot Nothing Then
                             If karikataSeikyuKbnData.ControlKbn = "1" Then
-                                karikataBackColor = System.Drawing.Color.FromArgb(&HFFFF00)
+                                karikataBackColor = System.Drawing.Color.FromArgb(&HFFFFFF00)
                             ElseIf karikataSeikyuKbnData.ControlKbn = "2" Then
-                                karikataBackColor = System.Drawing.Color.FromArgb(&HFF8C00)
+                                karikataBackColor = System.Drawing.Color.FromArgb(&HFFFF8C00)
                             ElseIf karikataSeikyuKbnData.ControlKbn = "3" Then
-                                karikataBackColor = System.Drawing.Color.FromArgb(&H9ACD32)
+                                karikataBackColor = System.Drawing.Color.FromArgb(&HFF9ACD32)
                             End If
                         End If
 
@@ -686,11 +686,11 @@ Partial Public Class frmZaiSwZaimu2Input
                         Dim kasikataBackColor As System.Drawing.Color = Nothing
                         If kasikataSeikyuKbnData IsNot Nothing Then
                             If kasikataSeikyuKbnData.ControlKbn = "1" Then
-                                kasikataBackColor = System.Drawing.Color.FromArgb(&HFFFF00)
+                                kasikataBackColor = System.Drawing.Color.FromArgb(&HFFFFFF00)
                             ElseIf kasikataSeikyuKbnData.ControlKbn = "2" Then
-                                kasikataBackColor = System.Drawing.Color.FromArgb(&HFF8C00)
+                                kasikataBackColor = System.Drawing.Color.FromArgb(&HFFFF8C00)
                             ElseIf kasikataSeikyuKbnData.ControlKbn = "3" Then
-                                kasikataBackColor = System.Drawing.Color.FromArgb(&H9ACD32)
+                                kasikataBackColor = System.Drawing.Color.FromArgb(&HFF9ACD32)
                             End If
                         End If
 
