@@ -337,7 +337,7 @@ Partial Public Class frmZaiSwZaimu2InputBase
             ' code is assigned again and the colour is refreshed.
             Dim tmpKariSeikyuKdata As ZaiFwSeikyuKbnData = SeikyuKbnData.FirstOrDefault(Function(row) row.SeikyuKbn = uclKariSeikyuKbn.DBValue)
 
-            If (karikataSeikyuKdata IsNot Nothing) AndAlso (tmpKariSeikyuKdata.Remarks <> karikataSeikyuKdata.Remarks) Then
+            If (karikataSeikyuKdata IsNot Nothing) AndAlso (tmpKariSeikyuKdata IsNot Nothing) AndAlso (tmpKariSeikyuKdata.Remarks <> karikataSeikyuKdata.Remarks) Then
                 uclKariSeikyuKbn.DBValue = tmpKariSeikyuKdata.SeikyuKbn
                 SetSeikyuKbnBackColor(uclKariSeikyuKbn, "")
             End If
@@ -365,7 +365,7 @@ Partial Public Class frmZaiSwZaimu2InputBase
 
             Dim tmpKashiSeikyuKdata As ZaiFwSeikyuKbnData = SeikyuKbnData.FirstOrDefault(Function(row) row.SeikyuKbn = uclKashiSeikyuKbn.DBValue)
 
-            If (kashikataSeikyuKdata IsNot Nothing) AndAlso (tmpKashiSeikyuKdata.Remarks <> kashikataSeikyuKdata.Remarks) Then
+            If (kashikataSeikyuKdata IsNot Nothing) AndAlso (tmpKashiSeikyuKdata IsNot Nothing) AndAlso (tmpKashiSeikyuKdata.Remarks <> kashikataSeikyuKdata.Remarks) Then
                 uclKashiSeikyuKbn.DBValue = tmpKashiSeikyuKdata.SeikyuKbn
                 SetSeikyuKbnBackColor(uclKashiSeikyuKbn, "")
             End If
