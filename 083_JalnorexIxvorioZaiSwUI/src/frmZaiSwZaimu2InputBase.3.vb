@@ -212,7 +212,7 @@ Partial Public Class frmZaiSwZaimu2InputBase
                 End If
 
                 If ActiveControl IsNot nextControl Then
-                    SelectNextControl(DirectCast(sender, Control), True, True, True, True)
+                    SelectNextControl(DirectCast(sender, Control), False, True, True, True)
                 End If
 
             End If
