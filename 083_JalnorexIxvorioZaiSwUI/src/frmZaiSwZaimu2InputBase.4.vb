@@ -761,9 +761,9 @@ Partial Public Class frmZaiSwZaimu2InputBase
             Else
                 Me.isForwardTabMove = True
                 Me.isForwardTabMoveByEnter = True
-            End If
 
-            Me.SelectNextControl(Me.uclKariSeikyuKbn, True, True, True, True)
+                Me.SelectNextControl(Me.uclKariSeikyuKbn, True, True, True, True)
+            End If
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("借方請求区分で埋め込みガイドを選択した時に例外が発生しました", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
