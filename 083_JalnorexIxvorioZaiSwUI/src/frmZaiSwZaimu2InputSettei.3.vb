@@ -264,7 +264,7 @@ Partial Public Class frmZaiSwZaimu2InputSettei
             ' This is in Finally so the result data is released on every close, whether or not
             ' anything changed and even after a failed save. Nothing may read
             ' InputSetteiResultData after this.
-            InputSetteiResultData.Dispose()
+            If InputSetteiResultData IsNot Nothing Then InputSetteiResultData.Dispose()
         End Try
     End Sub
 
