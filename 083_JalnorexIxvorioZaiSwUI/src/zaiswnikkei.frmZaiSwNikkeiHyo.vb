@@ -320,7 +320,7 @@ Partial Public Class frmZaiSwNikkeiHyo
         Finally
 
             '排他制御設定を行なっている場合
-            If Me.isFromZaiMenu Then
+            If Me.isFromZaiMenu AndAlso Not e.Cancel Then
                 '排他制御を解除する
                 ReleaseExclusion()
             End If
