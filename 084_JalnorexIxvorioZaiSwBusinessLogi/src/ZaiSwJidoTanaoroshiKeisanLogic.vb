@@ -71,7 +71,7 @@ Public Class ZaiSwJidoTanaoroshiKeisanLogic
 
         ' When no sales accounts are saved, the default is every "RangeUriage" account whose
         ' ShiyoKbn is "1".
-        If result Is Nothing Or result.C_ZaiShohinUriageKamoku.Count = 0 Then
+        If result Is Nothing OrElse result.C_ZaiShohinUriageKamoku.Count = 0 Then
             'デフォルト値の設定
             Dim kamokuBiz As New ZaiFwKanjoKamokuLogic
             Dim kanjoKamokuDs As ZaiKanjoKamokuData = kamokuBiz.GetKamokuDataByYosoShikibetsuID(userContext, "RangeUriage")
