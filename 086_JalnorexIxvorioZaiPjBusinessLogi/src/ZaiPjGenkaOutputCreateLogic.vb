@@ -1084,7 +1084,7 @@ Public Class ZaiPjGenkaOutputCreateLogic
         '月数
         addrow.Tsukisu = row.Tsukisu
         'プロジェクトコード
-        If row.ParentBumonCode Is String.Empty Then
+        If row.ParentBumonCode = String.Empty Then
             addrow.ProjectCode = pjBkCode
             'その他部門の場合
             addrow.ProjectName = pjBkName
