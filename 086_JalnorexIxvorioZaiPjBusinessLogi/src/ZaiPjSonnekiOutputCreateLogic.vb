@@ -443,6 +443,7 @@ Public Class ZaiPjSonnekiOutputCreateLogic
         End If
 
         '間接費出力対象の合計内部ID
+        Me.m_KansetsuhiOutput = New Integer() {}
         gokeiKamoku = gokeiKamokuLogic.GetGokeiKamokuDataByYosoShikibetsuID(userContext, "RangePjKansetsuhiOutput")
         If gokeiKamoku IsNot Nothing Then
             ' m_KansetsuhiOutput is read with Array.IndexOf in CreateMeisaiData.
