@@ -269,7 +269,7 @@ Public Class ZaiPjYosanOutputCreateLogic
                                 Case Is >= 2
                                     If row(0).GyoKbn.Equals(KanjoKamokuKbn) Then
                                         '帳票に科目を出力する処理を行う
-                                        YosanMeisaiRow = SetYosanMeisaiData(YosanMeisaiRow, ZaiPjBumonRow, row(0), ChohyoYosanRow(0), False)
+                                        YosanMeisaiRow = SetYosanMeisaiData(YosanMeisaiRow, ZaiPjBumonRow, row(0), Nothing, False)
 
                                         'コードが'1'の場合にコードを出す。'1'以外は'****'を出す
                                         If row(0).CodeOutputKbn.Equals(CodeOutputKbnSento) Then
