@@ -163,9 +163,11 @@ Partial Public Class ZaiBmGyosekiHyokaOutputCreateLogic
                 End If
             Next
 
-            ' Added even when every source row was dropped, so the result then holds one row with
-            ' header columns only. The total-account version adds its row only if tmp is set.
-            resultCZaiKamokuYosanData.C_ZaiKamokuYosan.AddC_ZaiKamokuYosanRow(CZaiKamokuYosanRow)
+            ' Added only if tmp is set, so with every source row dropped the result is empty, as in
+            ' the total-account version.
+            If tmp Then
+                resultCZaiKamokuYosanData.C_ZaiKamokuYosan.AddC_ZaiKamokuYosanRow(CZaiKamokuYosanRow)
+            End If
 
 
         End If
