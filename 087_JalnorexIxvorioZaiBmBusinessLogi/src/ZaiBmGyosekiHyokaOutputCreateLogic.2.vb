@@ -425,10 +425,10 @@ Partial Public Class ZaiBmGyosekiHyokaOutputCreateLogic
                     Dim m As CZaiBumonGyosekiHyokaOutputMeisaiData.C_ZaiBumonGyosekiHyokaOutputMeisaiRow()
 
                     Select Case meisai(k).Edaban
-                        Case 0
+                        Case 0, 1
                             m = CType(cZaiBumonGyosekiHyokaOutputMeisaiData(j).C_ZaiBumonGyosekiHyokaOutputMeisai.Select(String.Format("GyoRenban = {0} And Edaban = {1}", _
                                                                                                                 meisai(k).GyoRenban, _
-                                                                                                                0)), _
+                                                                                                                meisai(k).Edaban)), _
                                                                                 CZaiBumonGyosekiHyokaOutputMeisaiData.C_ZaiBumonGyosekiHyokaOutputMeisaiRow())
                         Case 2
                             m = CType(cZaiBumonGyosekiHyokaOutputMeisaiData(j).C_ZaiBumonGyosekiHyokaOutputMeisai.Select(String.Format("GyoRenban = {0} And Edaban = {1}", _
