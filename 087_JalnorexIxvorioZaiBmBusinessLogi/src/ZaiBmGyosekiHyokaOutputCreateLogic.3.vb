@@ -263,6 +263,7 @@ Partial Public Class ZaiBmGyosekiHyokaOutputCreateLogic
 
         ' maxIndex is reused as the 1-based number of the block being filled.
         maxIndex = 0
+        columnIndex = 0
         For count = 0 To komonsakiBumonInfoData.M_CmmZaiKomonsakiBumonInfo.Count - 1
             If syoriKbn = 2 Then
                 If komonsakiBumonInfoData.M_CmmZaiKomonsakiBumonInfo(count).BumonLevel.Equals(gyosekiHyokaInputData.OyaBumonLevel.ToString()) OrElse columnIndex Mod 6 = 0 Then
