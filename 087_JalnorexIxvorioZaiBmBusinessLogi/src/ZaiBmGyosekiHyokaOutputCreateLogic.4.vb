@@ -730,14 +730,11 @@ Partial Public Class ZaiBmGyosekiHyokaOutputCreateLogic
                 Dim bumonSyunyuJunRieki As Decimal = 0
                 Dim bumonSyunyuJunRiekiRuikei As Decimal = 0
 
-                ' These three have no initializer, so Visual Basic keeps their values from one
-                ' pass of this loop to the next, because a block variable lives for the whole
-                ' procedure. They keep adding up across columns and across layouts, unlike the
-                ' accumulators above, which restart at 0 for every column. Adding "= 0" here would
-                ' change every trend mark and budget basis built from them.
-                Dim zenSyaHyoyoKingakuTogetsu As Decimal
-                Dim zenSyaHankanhiYosanGaku As Decimal
-                Dim uriageKoseiHi As Decimal
+                ' These three are reset to 0 for every column, like the accumulators above, so
+                ' each column's trend marks and budget basis use only that column's budgets.
+                Dim zenSyaHyoyoKingakuTogetsu As Decimal = 0
+                Dim zenSyaHankanhiYosanGaku As Decimal = 0
+                Dim uriageKoseiHi As Decimal = 0
 
                 ' 列が全社計の場合
                 If CStr(bumonLayout(renban)(c)).Equals("全社計") Then
