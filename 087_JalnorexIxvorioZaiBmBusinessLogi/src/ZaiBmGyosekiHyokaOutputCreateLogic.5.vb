@@ -553,7 +553,7 @@ Partial Public Class ZaiBmGyosekiHyokaOutputCreateLogic
                     If tsukisu = 13 Then
                         ' For month 13, the marker uses the annual budget figure, read with month
                         ' argument 0, instead of a sum of monthly budgets.
-                        bumonGyosekiHyokaOutputMeisaiRow = SetKigo(bumonGyosekiHyokaOutputMeisaiRow, GetKingakuFromKamokuYosan(0, "NenYosanGaku", syoriKamokuYosanDataRow(0), False), 0)
+                        bumonGyosekiHyokaOutputMeisaiRow = SetKigo(bumonGyosekiHyokaOutputMeisaiRow, Decimal.Multiply(GetKingakuFromKamokuYosan(0, "NenYosanGaku", syoriKamokuYosanDataRow(0), False), seigo), 0)
                     Else
                         ' For months other than 13, the marker compares against the budget to
                         ' date. This is the signed monthly budget summed over months 1 to tsukisu.
@@ -574,7 +574,7 @@ Partial Public Class ZaiBmGyosekiHyokaOutputCreateLogic
                     If tsukisu = 13 Then
                         ' This follows the same rule as the account branch: month 13 reads the
                         ' annual figure, and other months sum the monthly budgets.
-                        bumonGyosekiHyokaOutputMeisaiRow = SetKigo(bumonGyosekiHyokaOutputMeisaiRow, GetKingakuFromGokeiKamokuYosan(0, "NenYosanGaku", syoriGokeiKamokuYosanDataRow(0), False), 0)
+                        bumonGyosekiHyokaOutputMeisaiRow = SetKigo(bumonGyosekiHyokaOutputMeisaiRow, Decimal.Multiply(GetKingakuFromGokeiKamokuYosan(0, "NenYosanGaku", syoriGokeiKamokuYosanDataRow(0), False), seigo), 0)
                     Else
                         Dim nenYosanGaku As Decimal = 0
                         For i As Integer = 1 To tsukisu
