@@ -471,7 +471,7 @@ Partial Public Class ZaiBmGyosekiHyokaOutputCreateLogic
                     bumonGyosekiHyokaOutputMeisaiRow = Me.SetKigo(bumonGyosekiHyokaOutputMeisaiRow, _
                                                       Me.GetKingakuFromBumonGokeiKamokuYosan(0, "NenYosanGaku", _
                                                         syoriBumonGokeiKamokuYosanRow(0), _
-                                                        False), pos)
+                                                        False) * bumonGokeiKamokuYosanGaku, pos)
 
                 Else
                     '累計発生額取得
