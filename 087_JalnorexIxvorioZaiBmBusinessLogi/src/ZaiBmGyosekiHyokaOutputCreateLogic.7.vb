@@ -360,9 +360,11 @@ END_PROC:
 
             Next loopCount
 
-            ' Unlike the single-row case, one merged row is added even when every input row
+            ' As in the single-row case, no merged row is added when every input row
             ' was zero.
-            tmpKamokuZandakaData.C_ZaiKamokuZandaka.AddC_ZaiKamokuZandakaRow(tmpRow)
+            If isNotInsert = True Then
+                tmpKamokuZandakaData.C_ZaiKamokuZandaka.AddC_ZaiKamokuZandakaRow(tmpRow)
+            End If
         End If
 
         ' The table holds at most one row, so the result has zero or one element.
