@@ -990,10 +990,10 @@ Public Class ZaiBmHaifugakuOutputCreateLogic
                         ElseIf chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).CodeOutputKbn.Equals("1") AndAlso hasFukusuGyou Then
                             meisaiNewRow.KamokuCode = chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(minExCount).KamokuCodeChar.ToString
                         ElseIf Not hasFukusuGyou Then
-                            meisaiNewRow.KamokuCode = chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(minExCount).KamokuCode.ToString
+                            meisaiNewRow.KamokuCode = chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).KamokuCode.ToString
                         End If
                     Else
-                        meisaiNewRow.KamokuCode = chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(minExCount).KamokuCode.ToString
+                        meisaiNewRow.KamokuCode = chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).KamokuCode.ToString
                     End If
                 Else
                     ' On a single-row line, an account line shows its own code and a total
