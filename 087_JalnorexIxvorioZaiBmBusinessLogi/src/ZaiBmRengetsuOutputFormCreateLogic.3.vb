@@ -609,9 +609,9 @@ Partial Public Class ZaiBmRengetsuOutputFormCreateLogic
                                 If (yosanData IsNot Nothing AndAlso yosanData.Length <> 0) Then
                                     If shutsuKingaku = 1 Then
                                         If tsukisu = ChohyoNumber Then
-                                            yosanKingaku = Me.GetYosanKingaku(12, "YosanGaku", "", yosanData(0))
+                                            yosanKingaku = Me.GetYosanKingaku(month, "YosanGaku", "", yosanData(0))
                                         Else
-                                            yosanKingaku = Me.GetYosanKingaku(tsukisu, "YosanGaku", "", yosanData(0))
+                                            yosanKingaku = Me.GetYosanKingaku(month, "YosanGaku", "", yosanData(0))
                                         End If
                                     Else
                                         ' For shutsuKingaku 2, the budget is summed from month
