@@ -74,7 +74,7 @@ Partial Public Class ZaiBmRengetsuOutputFormCreateLogic
             ' up to tsukisu whatever the monthly mode is.
             If kessanShiwake = 1 Then
                 bumonRengetsuMeisaiRow.RuikeiKingaku = GetKingaku(tsukisu, "HaifuRuikeiGaku", "", bumonGokeiZandakaDataRow(0))
-            ElseIf kessanShiwake = 2 Then
+            ElseIf kessanShiwake = 0 Then
                 bumonRengetsuMeisaiRow.RuikeiKingaku = GetKingaku(tsukisu, "HaifuRuikeiGaku", "KessanNashi", bumonGokeiZandakaDataRow(0))
             End If
         Else ' ADD 2013/12/13 #3000
