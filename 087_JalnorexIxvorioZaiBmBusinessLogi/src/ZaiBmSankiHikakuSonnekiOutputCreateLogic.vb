@@ -863,7 +863,7 @@ Public Class ZaiBmSankiHikakuSonnekiOutputCreateLogic
                     zenkiDs.C_ZaiBumonGokeiZandaka.ImportRow(zenkiRow)
                     zenZenkiDs.C_ZaiBumonGokeiZandaka.ImportRow(zenZenkiRow)
 
-                    Return currentIndex
+                    Return i
                 End If
             End If
         Next i
