@@ -67,8 +67,8 @@ Partial Public Class ZaiBmSonnekiOutputCreateLogic
         '期首月をセット
         monthCount = bmSonnekiInputData.TsukisuFrom
 
-        ' Both sums below cover every row of this SetteiKbn and are taken once, before the
-        ' month loop. So zenshaNinzu reads only the Tsuki column of TsukisuFrom. DBNull month
+        ' Both sums below cover every row of this SetteiKbn. zenshaNinzu is taken here for
+        ' TsukisuFrom and again for each month inside the month loop. DBNull month
         ' values are skipped.
         allZenshaNinzuMenseki = bumonNinzu.M_ZaiBumonNinzuMenseki.Select("SetteiKbn = " & headerFlag)
         For n = 0 To allZenshaNinzuMenseki.Length - 1
@@ -86,6 +86,12 @@ Partial Public Class ZaiBmSonnekiOutputCreateLogic
         skipCount = 0
 
         For bumonCount = 0 To kesuCount
+            zenshaNinzu = 0
+            For n = 0 To allZenshaNinzuMenseki.Length - 1
+                If Not allZenshaNinzuMenseki(n)("Tsuki" & monthCount) Is DBNull.Value Then
+                    zenshaNinzu = zenshaNinzu + DirectCast(allZenshaNinzuMenseki(n)("Tsuki" & monthCount), Decimal)
+                End If
+            Next
             'クラス初期化
             bumonInfoList = New ArrayList
 
@@ -278,8 +284,8 @@ Partial Public Class ZaiBmSonnekiOutputCreateLogic
 
                                 If bmSonnekiInputData.KiKbn = 1 Then
                                     ' With KiKbn 1 the remainder is the company total less
-                                    ' zenshaNinzu, which holds the sum for the first month of
-                                    ' the range only. Example: a total of 120 against 100
+                                    ' zenshaNinzu, which holds the sum for the current month.
+                                    ' Example: a total of 120 against 100
                                     ' gives 20 for "その他".
                                     header7("Ninzu" & skipCount) = bumonHeader.Ninzu1 - zenshaNinzu
                                 Else
