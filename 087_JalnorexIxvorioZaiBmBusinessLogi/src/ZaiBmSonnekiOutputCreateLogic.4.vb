@@ -1259,13 +1259,14 @@ Partial Public Class ZaiBmSonnekiOutputCreateLogic
                                      gokeiHaifuRuikeiGakuKessan, kessanFlag2, dSetteiList)
 
                                         ' The ratio base is fixed at the group's first department.
-                                        ' With a whole-company line the base is column 1.
+                                        ' With a whole-company line the base is the column just
+                                        ' written for that department.
                                         ' Otherwise it is that department's cumulative allocation,
                                         ' with or without the KessanNashi columns depending on
                                         ' KessanShiwake.
                                         If l2 = 0 Then
                                             If zenshaFlag = 1 Then
-                                                standardgokeiKingaku = nextSettei.RuikeiKingaku1
+                                                standardgokeiKingaku = DirectCast(nextSettei("RuikeiKingaku" & dSetteiList.ToString), Decimal)
                                             Else
                                                 If bmSonnekiInputData.KessanShiwake = 1 Then
                                                     standardgokeiKingaku = gokeiHaifuRuikeiGaku
