@@ -839,6 +839,9 @@ Partial Public Class ZaiBmYosanKanriFormOutputCreateLogic
 
                             End If
 
+                            '共通費の行は行連番ごとに一行のみ
+                            Exit For
+
                         End If
 
                     Next
