@@ -250,7 +250,7 @@ Partial Public Class ZaiBmYosanKanriFormOutputCreateLogic
                 ' A new detached row is made on each pass, so no copy from an earlier pass
                 ' carries over into the next join.
                 tempBlankRow = zaiGokeiKamokuDataset.C_ZaiGokeiKamokuZandaka.NewC_ZaiGokeiKamokuZandakaRow              ' 空レコードを生成
-                tempBlankRow = Me.CreateGokeiKamokuZandakaData(tempBlankRow, gokeiKamokuZandakaRow(0))                 ' 金額のコピー
+                tempBlankRow = Me.CreateGokeiKamokuZandakaData(tempBlankRow, gokeiKamokuZandakaRow(k))                 ' 金額のコピー
                 ' targetRow is reassigned from the join on every pass. It is added to the
                 ' table only once, after the loop.
                 targetRow = Me.JoinGokeiKamokuZandakaData(targetRow, tempBlankRow, chohyoOrderExRow)   ' 科目単位と合計科目レコードの出力順を考慮して金額を加算
