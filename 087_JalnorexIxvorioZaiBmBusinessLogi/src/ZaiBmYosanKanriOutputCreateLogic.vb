@@ -261,7 +261,7 @@ Public Class ZaiBmYosanKanriOutputCreateLogic
                 '■部門予算管理帳票用明細データ
                 Dim bumonYosanKanriMeisaiData As CZaiBumonYosanKanriOutputMeisaiData = _
                         Me.MakeBumonYosanKanriOutputMeisai(tsukisu, bumonNaibuID(bCount), _
-                         shijiData, junUriageKingaku, junUriageKingaku, yosanKanriHeaderData(sheetIndex), _
+                         shijiData, junUriageKingaku, tokiSeizoGenkaKingaku, yosanKanriHeaderData(sheetIndex), _
                          chohyoOrderExDs, bumonGokeiZandakaDs, bumonGokeiKamokuYosanDs, _
                          outputStyleRow, gokeiKamokuNaibuIDList)
 
@@ -1159,7 +1159,7 @@ Public Class ZaiBmYosanKanriOutputCreateLogic
                                 '各月累計予算算出完了
                                 bumonYosanKanriOutputMeisaiRow.RuikeiYosan = ruikeiYosanKei * gyoSeifuKbn
                             Else
-                                bumonYosanKanriOutputMeisaiRow.RuikeiYosan = syoriGokeiKamokuYosanData.NenYosanGaku
+                                bumonYosanKanriOutputMeisaiRow.RuikeiYosan = syoriGokeiKamokuYosanData.NenYosanGaku * gyoSeifuKbn
                             End If
                         Else
                             bumonYosanKanriOutputMeisaiRow.SetRuikeiYosanNull()
