@@ -170,6 +170,7 @@ Public Class ZaiBmZandakaRengetsuOutputCreateLogic
         ' stays in range; with zero or one line it does not run at all.
         For RecCount = 0 To shoriBumonZanRenMeisaiData.C_ZaiBumonZandakaRengetsuMeisai.Count - 2
             KasenKbn = shoriBumonZanRenMeisaiData.C_ZaiBumonZandakaRengetsuMeisai(RecCount).KasenKbn
+            shoribumonCode = shoriBumonZanRenMeisaiData.C_ZaiBumonZandakaRengetsuMeisai(RecCount).BumonCode
             If KasenKbn < shoriBumonZanRenMeisaiData.C_ZaiBumonZandakaRengetsuMeisai(RecCount + 1).KasenKbn Then
                 ' A rise onto a line of another department is not copied back; instead
                 ' shoribumonCode moves to that department. This depends on the lines being grouped
