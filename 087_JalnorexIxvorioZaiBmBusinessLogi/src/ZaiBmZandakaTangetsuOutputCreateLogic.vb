@@ -174,9 +174,10 @@ Public Class ZaiBmZandakaTangetsuOutputCreateLogic
         ' change never travels further up.
         For i As Integer = 0 To bumonZandakaTangetsuMeisaiData.C_ZaiBumonZandakaTangetsuMeisai.Count - 2
             startKasenKbn = bumonZandakaTangetsuMeisaiData.C_ZaiBumonZandakaTangetsuMeisai(i).KasenKbn
+            startKotuf = bumonZandakaTangetsuMeisaiData.C_ZaiBumonZandakaTangetsuMeisai(i).BumonCode
 
-            ' startKotuf is only updated inside this branch, that is, only when the next row's
-            ' KasenKbn is larger.
+            ' startKotuf holds the department of the current row, so only a next row of the
+            ' same department passes its larger KasenKbn back.
             If startKasenKbn < bumonZandakaTangetsuMeisaiData.C_ZaiBumonZandakaTangetsuMeisai(i + 1).KasenKbn Then
                 If startKotuf = bumonZandakaTangetsuMeisaiData.C_ZaiBumonZandakaTangetsuMeisai(i + 1).BumonCode Then
                     ' Only KasenKbn is overwritten here. AmikakeKbn was copied from KasenKbn
