@@ -124,6 +124,7 @@ Namespace Global.Jalnorex.Ixvorio.Evrilix.Fw.UI
                 End Select
                 MyBase.WndProc(m)
             Catch ex As Exception
+                UIUtil.ShowErrorMessage("入力欄のメッセージ処理で例外が発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Error, False)
             End Try
         End Sub
 
