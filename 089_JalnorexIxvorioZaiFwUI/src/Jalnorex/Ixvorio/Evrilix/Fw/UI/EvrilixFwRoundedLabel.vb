@@ -42,7 +42,7 @@ Namespace Global.Jalnorex.Ixvorio.Evrilix.Fw.UI
             Dim rect = ClientRectangle
             ' R is the arc's width and height, so the corner radius is R/2. For example, 100x30
             ' gives R=15 and rounds the ends fully.
-            Dim R = If(_autoCornerRadius, Math.Min(rect.Width, rect.Height) \ 2,
+            Dim R = If(_autoCornerRadius, Math.Max(1, Math.Min(rect.Width, rect.Height) \ 2),
                                 _cornerRadius)
 
             Dim path = New Drawing2D.GraphicsPath()
@@ -73,6 +73,7 @@ Namespace Global.Jalnorex.Ixvorio.Evrilix.Fw.UI
 
             ' Clips the control to the rounded shape, so the corners neither draw nor take clicks.
             Region = New Region(path)
+            path.Dispose()
         End Sub
     End Class
 End Namespace
