@@ -827,8 +827,8 @@ Processing:
         If Value.Length = 0 Then
 
         Else
-            ' One space is appended per pass, from the current length through MaxLength inclusive.
-            For i = Value.Length To Me.txtBumonCode.MaxLength
+            ' One space is appended per pass, from the current length up to MaxLength.
+            For i = Value.Length To Me.txtBumonCode.MaxLength - 1
                 Value = Value & " "
             Next
         End If
