@@ -112,7 +112,7 @@ Public Class ZaiFwChoseiKbnTextEditor
         ' In Windows Forms, Leave fires before Validating, so a row picked in the open guide is
         ' written into the text before the existence check above reads it.
         Dim Row As System.Data.DataSet = Me.m_ChoseiKbnGuide.DeleteGuide()
-        If Row IsNot Nothing Then
+        If Row IsNot Nothing AndAlso Not Me.ReadOnly AndAlso Me.Enabled Then
             Me.txtChoseiKbn.Text = NullReplace.NStr(Row.Tables(0).Rows(0)("Code"))
             ' The text is set from code rather than typed, so Modified is set explicitly to let
             ' the host treat the picked code as a change.
