@@ -143,7 +143,7 @@ Public Class ZaiFwClipNoteButton
 
     Private Sub ZaiFwClipNoteButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Click
         'EnterキーとSpaceキーの両方で発生するので、その対応
-        If TempDate.AddSeconds(0.5) > Now Then
+        If TempDate.AddSeconds(0.5) <= Now Then
             DispClip()
         End If
         ' Reset on every Click, whether or not the note opened.
