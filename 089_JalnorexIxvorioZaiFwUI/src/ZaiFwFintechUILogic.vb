@@ -196,10 +196,12 @@ Public Class ZaiFwFintechUILogic
 
         Using memoryStream As New MemoryStream(tuR)
 
-            Dim bitmap As New Bitmap(memoryStream)
-            Dim returnBitmap As System.Drawing.Image = Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwUIUtil.GetExifInfoReflectionImage(bitmap)
+            Using bitmap As New Bitmap(memoryStream)
+                Using returnBitmap As System.Drawing.Image = Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwUIUtil.GetExifInfoReflectionImage(bitmap)
 
-            returnBitmap.Save(outputPath)
+                    returnBitmap.Save(outputPath)
+                End Using
+            End Using
 
         End Using
 
@@ -221,10 +223,12 @@ Public Class ZaiFwFintechUILogic
 
         Using memoryStream As New MemoryStream(tuR)
 
-            Dim bitmap As New Bitmap(memoryStream)
-            Dim returnBitmap As System.Drawing.Image = Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwUIUtil.GetExifInfoReflectionImage(bitmap)
+            Using bitmap As New Bitmap(memoryStream)
+                Using returnBitmap As System.Drawing.Image = Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwUIUtil.GetExifInfoReflectionImage(bitmap)
 
-            returnBitmap.Save(outputPath)
+                    returnBitmap.Save(outputPath)
+                End Using
+            End Using
         End Using
 
     End Sub
@@ -517,14 +521,13 @@ Public Class ZaiFwFintechUILogic
     End Function
     Public Function BankFileDataConvert(userContext As UserContextData, filePath As String, industryCD As String) As ZaiFwFintechBankFileDataConvertResultModel
 
+        Me.GetFintechInfoData(userContext)
         Me.GethirobaData(userContext)
         Me.Get_KigyoID(userContext)
 
         Dim result As ZaiFwFintechBankFileDataConvertResultModel
         Using model As New ZaiFwFintechBankFileDataConvertModel
-            ' fintechInfoData is not loaded by this method. An earlier call on this instance,
-            ' such as GetFintechInfo or GetAnalysis, must have filled it, or this line throws
-            ' NullReferenceException.
+            ' fintechInfoData is loaded above when it is not yet cached on this instance.
             model.GroupID = fintechInfoData.FintechGroupID
             If kigyoID <> "" Then
                 model.KomonsakiGroupID = kigyoID
