@@ -131,7 +131,8 @@ Public Class ZaiFwFreezableResultNumericEditor : Inherits JalnorexNumericEditor
     <Description("Trueで上書き機能を使用、Falseで上書き機能を不使用")> _
     Public Property UseOverWrite() As Boolean
         Get
-            Return m_UseOverWrite
+            ' While ViewOnly is True the feature is off; the kept flag returns when ViewOnly ends.
+            Return m_UseOverWrite AndAlso Not m_ViewOnly
         End Get
         Set(ByVal value As Boolean)
 
@@ -190,7 +191,9 @@ Public Class ZaiFwFreezableResultNumericEditor : Inherits JalnorexNumericEditor
 
                 ' Must run before m_ViewOnly is set to True, because the UseOverWrite setter
                 ' ignores every call while ViewOnly is True.
+                Dim keepUseOverWrite As Boolean = m_UseOverWrite
                 UseOverWrite = False
+                m_UseOverWrite = keepUseOverWrite
                 Me.ReadOnly = True
                 CType(Me, GrapeCity.Win.Input.Number).ForeColor = DefaultMyForeColor
                 CType(Me, GrapeCity.Win.Input.EditBase).BackColor = ViewOnlyBackColor
@@ -352,7 +355,7 @@ Public Class ZaiFwFreezableResultNumericEditor : Inherits JalnorexNumericEditor
         If Me.IsValueFreeze Then
             ' Returning True marks the key as handled, so while frozen the base editor never
             ' receives these paste, cut and minus keys.
-            If ((keyData And Keys.Control) = Keys.Control AndAlso ((keyData And Keys.KeyCode) = Keys.V OrElse (keyData And Keys.KeyCode) = Keys.X OrElse (keyData And Keys.Back) = Keys.Back OrElse (keyData And Keys.Delete) = Keys.Delete)) OrElse ((keyData And Keys.Shift) = Keys.Shift AndAlso ((keyData And Keys.KeyCode) = Keys.Insert OrElse (keyData And Keys.KeyCode) = Keys.Delete)) OrElse ((keyData And Keys.KeyCode) = Keys.Subtract OrElse (keyData And Keys.KeyCode) = Keys.OemMinus) Then
+            If ((keyData And Keys.Control) = Keys.Control AndAlso ((keyData And Keys.KeyCode) = Keys.V OrElse (keyData And Keys.KeyCode) = Keys.X OrElse (keyData And Keys.KeyCode) = Keys.Back OrElse (keyData And Keys.KeyCode) = Keys.Delete)) OrElse ((keyData And Keys.Shift) = Keys.Shift AndAlso ((keyData And Keys.KeyCode) = Keys.Insert OrElse (keyData And Keys.KeyCode) = Keys.Delete)) OrElse ((keyData And Keys.KeyCode) = Keys.Subtract OrElse (keyData And Keys.KeyCode) = Keys.OemMinus) Then
                 Return True
             End If
         End If
