@@ -2446,6 +2446,9 @@ Public Class ZaiFwGetsujiSelector
         sel = m_SelectState        '条件キャンセル用に保持しておく
         Me.saveSelectState = sel
         Me.saveLockState = m_LockState
+        Dim kikanSaveIndex As Integer = Me.saveSelectedIndex
+        Dim kikanSaveMode As Integer = Me.CmbSelectIndex
+        Dim kikanSaveLock As ButtonState = m_LockState
 
         Using form As New frmZaiFwGetsujiSelectorKikanShitei
             'データを渡して画面起動
@@ -2482,12 +2485,16 @@ Public Class ZaiFwGetsujiSelector
                 Next
 
                 Dim eventArgs As New CancelEventArgs()
-                RaiseEvent SelectChanging(Me, saveSelectedIndex, saveSelectState, eventArgs)
+                RaiseEvent SelectChanging(Me, kikanSaveIndex, sel, eventArgs)
 
                 If eventArgs.Cancel Then
-                    Me.m_SelectState = Me.saveSelectState
-                    Me.m_LockState = Me.saveLockState
-                    Me.CmbGetujiNenjiSelect.SelectedIndex = saveSelectedIndex
+                    Me.m_SelectState = sel
+                    Me.m_LockState = kikanSaveLock
+                    Me.saveSelectState = sel
+                    Me.saveLockState = kikanSaveLock
+                    Me.saveSelectedIndex = kikanSaveIndex
+                    Me.CmbSelectIndex = kikanSaveMode
+                    Me.CmbGetujiNenjiSelect.SelectedIndex = kikanSaveIndex
                     DrawNowStateButton()
 
                 Else
