@@ -319,12 +319,13 @@ Public Class ZaiFwGokeiKamokuIDTextEditor
     End Sub
 
     ''' <summary>
-    ''' If the guide is still open on leaving, DeleteGuide returns its current row. That code is
-    ''' taken as typed input and Modified is set so the host treats it as a user edit.
+    ''' If the guide is still open on leaving, DeleteGuide returns its current row. Unless ReadOnly
+    ''' or disabled, that code is taken as typed input and Modified is set so the host treats it as
+    ''' a user edit.
     ''' </summary>
     Private Sub txtGokeiKamoku_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtGokeiKamoku.Leave
         Dim DrawData As DataSet = Me.m_GokeiGuide.DeleteGuide()
-        If Not DrawData Is Nothing Then
+        If Not DrawData Is Nothing AndAlso Not Me.ReadOnly AndAlso Me.Enabled Then
             Me.txtGokeiKamoku.Text = Framework.Library.NullReplace.NStr(DrawData.Tables(0).Rows(0)("Code"))
             Me.txtGokeiKamoku.Modified = True
         End If
