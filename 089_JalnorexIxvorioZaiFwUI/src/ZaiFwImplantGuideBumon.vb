@@ -265,11 +265,11 @@ Public Class ZaiFwImplantGuideBumon
             ' The forward step is clamped so the last row ends at the bottom of the view. With
             ' MaxMRows 30, 12 visible rows and top 10, 22 > 18, so top becomes 18 and rows 18-29
             ' are shown.
-            If shtBumon.TopLeft.MRow + showMrows > shtBumon.MaxMRows - showMrows Then
+            If shtBumon.TopLeft.MRow + showMrows > shtBumon.MaxMRows - GridViewCount() Then
                 '１ページに満たない場合の表示補正
 
                 ' 最終行が表示行の最後の行になるように位置を調整( ＋ 1fixed )
-                shtBumon.TopLeft = New MPosition(shtBumon.MaxMRows - showMrows, shtBumon.TopLeft.Column, 0)
+                shtBumon.TopLeft = New MPosition(shtBumon.MaxMRows - GridViewCount(), shtBumon.TopLeft.Column, 0)
 
             Else
                 shtBumon.TopLeft = New MPosition(shtBumon.TopLeft.MRow + showMrows, shtBumon.TopLeft.Column, 0)
