@@ -529,7 +529,7 @@ Public Class ZaiFwImplantGuideHojoKamoku
             drawOptions(0) = "[ア-オ, ァ-ォ,ヴ,カ-ゴ,ヵ,ヶ,サ-ゾ]*"
             drawOptions(1) = "[タ-ド,ナ-ノ,ハ-ポ]*"
             drawOptions(2) = "[マ-モ,ヤ-ヨ,ャ-ョ,ラ-ロ]*"
-            drawOptions(3) = "[ワ-ン,Ａ-ｚ,!ア-オ,!ァ-ォ,!ヴ,!カ-ゴ,!ヵ,!ヶ,!サ-ゾ,!タ-ド,!ナ-ノ,!ハ-ポ,!マ-モ,!ヤ-ヨ,!ャ-ョ,!ラ-ロ]*"
+            drawOptions(3) = "[ワ-ン,Ａ-ｚ]*"
 
             Dim pCount() As Integer = {0, 0, 0, 0}
             ' 『ア行』『カ行』『サ行』『その他』の順にソートを行う
@@ -577,7 +577,7 @@ Public Class ZaiFwImplantGuideHojoKamoku
                 If Equals(lwFuriganaHead, "") Then
                     AddSIchekFlg = True
                 Else
-                    If lwFuriganaHead Like drawOptions(3) = True Then
+                    If lwFuriganaHead Like drawOptions(3) OrElse lwFuriganaHead Like "[!ア-ヶ,!Ａ-ｚ]*" Then
                         AddSIchekFlg = True
                     End If
                 End If
