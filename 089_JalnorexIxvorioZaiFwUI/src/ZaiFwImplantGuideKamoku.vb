@@ -507,7 +507,7 @@ Public Class ZaiFwImplantGuideKamoku
                         Dim _pos As New GrapeCity.Win.ElTabelle.MPosition(0, _clm, 0)
                         ' With one hit the code can only sit in row 0 of some group column, so
                         ' only that row is compared.
-                        If Object.Equals(shtKamoku.Item(_pos).Value, _searchKamokuCode) Then
+                        If NInt(shtKamoku.Item(_pos).Value) = _searchKamokuCode Then
                             shtKamoku.ActivePosition = _pos
                             shtKamoku.TopLeft = New GrapeCity.Win.ElTabelle.MPosition(0, 0, 0)
                         End If
