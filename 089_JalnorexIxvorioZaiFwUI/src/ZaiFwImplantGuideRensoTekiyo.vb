@@ -701,9 +701,13 @@ Public Class ZaiFwImplantGuideRensoTekiyo
                     'フォーカス・アクティブ位置の決定
                     Me.shtRensoTekiyo.ActivePosition = New GrapeCity.Win.ElTabelle.MPosition(row, col, 0)
 
-                    Call SetKariKashiClick(row, col)
+                    If IsInvoiceTokurei AndAlso j = 2 Then
+                        Me.SelectGuide(code)
+                    Else
+                        Call SetKariKashiClick(row, col)
 
-                    Me.SelectGuide(Me.shtRensoTekiyo(row, col + 4, 0).Value)
+                        Me.SelectGuide(Me.shtRensoTekiyo(row, col + 4, 0).Value)
+                    End If
                     ret = True
 
                     ' This leaves only the row loop, and the other blocks are still scanned.
