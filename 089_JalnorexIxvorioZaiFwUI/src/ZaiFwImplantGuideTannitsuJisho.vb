@@ -581,6 +581,7 @@ Public Class ZaiFwImplantGuideTannitsuJisho
 
         If Rows.Length > 0 Then
             SetLabelColor(lblAll)
+            Me.m_selectKana = 0
 
             Dim UseCode As String
             Dim cl As Integer
