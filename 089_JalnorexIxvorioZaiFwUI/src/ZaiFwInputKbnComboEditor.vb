@@ -11,8 +11,8 @@ Public Class ZaiFwInputKbnComboEditor
     Inherits ZaiFwUserControlBase
     Implements Framework.UI.IJalnorexErrorControl
     ''' <summary>
-    ''' Holds the index last reported by the inner control's SelectedIndexChanged. It starts at 0
-    ''' before any items exist, so it can disagree with the inner control until that event fires.
+    ''' Holds the index last reported by the inner control's SelectedIndexChanged. SelectedIndex
+    ''' reads the inner control itself, not this copy.
     ''' </summary>
     Private m_SelectedIndex As Integer = 0
 
@@ -180,9 +180,9 @@ Public Class ZaiFwInputKbnComboEditor
      System.ComponentModel.DefaultValue(0)> _
     Public Property SelectedIndex() As Integer
         Get
-            ' This returns the cached value, not cboInputKbn.SelectedIndex. A selection change
-            ' that raises no SelectedIndexChanged is not seen here.
-            Return m_SelectedIndex
+            ' This reads cboInputKbn.SelectedIndex directly, so it matches the inner control even
+            ' before any SelectedIndexChanged has fired.
+            Return cboInputKbn.SelectedIndex
         End Get
         Set(ByVal Value As Integer)
             cboInputKbn.SelectedIndex = Value
@@ -342,8 +342,7 @@ Public Class ZaiFwInputKbnComboEditor
     End Sub
 
     Private Sub cboInputKbn_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboInputKbn.SelectedIndexChanged
-        ' The cache is updated before the event is raised, so host handlers that read
-        ' SelectedIndex see the new index.
+        ' The copy is updated before the event is raised.
         Me.m_SelectedIndex = Me.cboInputKbn.SelectedIndex
         RaiseEvent SelectedIndexChanged(Me, e)
     End Sub
