@@ -286,9 +286,12 @@ Public Class ZaiFwKamokuHojoIDTextEditor
         End Get
         Set(ByVal Value As Integer)
 
-            ' Setting -1 writes the text "-1", not an empty box. The getter still returns -1 in
-            ' both cases.
-            txtKamokuCode.Text = CStr(Value)
+            ' Setting -1 clears the box. The getter returns -1 for an empty box.
+            If Value = -1 Then
+                txtKamokuCode.Text = ""
+            Else
+                txtKamokuCode.Text = CStr(Value)
+            End If
             ' The sub-account box is given the new account's internal ID so the two boxes stay
             ' paired. SetKamokuNaibuIDDBValue follows the same order.
             txtHojoKamokuCode.KamokuNaibuID = txtKamokuCode.GetKamokuNaibuID()
