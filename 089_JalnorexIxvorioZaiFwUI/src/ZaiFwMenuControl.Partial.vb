@@ -240,8 +240,8 @@ Partial Public Class frmZaiFwMenu
     ''' </summary>
     Public Overrides Sub ChildFormClosed(ChildFormName As String)
         ' This copy is the before-state of basic settings, taken before the reload below, so
-        ' the flag comparison and UpdateBumonData can see the old values. It is disposed at
-        ' the end.
+        ' the flag comparison and UpdateBumonData can see the old values. It is disposed
+        ' before the method returns.
         Dim zaiBasicInfoDataTemp = CType(m_ZaiBasicInfoData.Copy(), ZaiBasicInfoData)
         Dim bumonDataOld As CmmZaiKomonsakiBumonInfoData = Nothing
 
@@ -252,7 +252,10 @@ Partial Public Class frmZaiFwMenu
 
         ' When neither input flag is set, the rest is skipped: no data reload, page rebuild,
         ' button update or fintech restart.
-        If Not IsMainInputKbn AndAlso Not IsSubInput Then Exit Sub
+        If Not IsMainInputKbn AndAlso Not IsSubInput Then
+            zaiBasicInfoDataTemp.Dispose()
+            Exit Sub
+        End If
 
         m_KomonsakiInfo = menuGW.GetCmmKomonsakiInfoData(UserContext)
         Me.m_ZaiBasicInfoData = zaiBasicInfoGW.GetBasicInfoData(UserContext)
