@@ -68,13 +68,11 @@ Public Class ZaiFwSeikyuKbnComboEditor
     <DesignerSerializationVisibility(DesignerSerializationVisibility.Visible)>
     Public Overrides Property Text() As String
         Get
-            ' Returns the selected item's Value, which is the SeikyuKbn, not the "code:name" text
-            ' shown. The setter instead writes the display text, so a value read here is not the
-            ' form the setter takes.
+            ' Returns the "code:name" text shown, the same form the setter writes.
             If Me.cboSeikyuKbn.SelectedItem Is Nothing Then
                 Return String.Empty
             Else
-                Return Me.cboSeikyuKbn.SelectedItem.Value.ToString()
+                Return Me.cboSeikyuKbn.Text
             End If
         End Get
         Set(ByVal value As String)
@@ -95,18 +93,19 @@ Public Class ZaiFwSeikyuKbnComboEditor
             If Me.cboSeikyuKbn.Text.Trim = String.Empty Then
                 Return String.Empty
             Else
-                ' Takes everything before the first colon of the display text, including any
-                ' padding. The entry "5 :N" yields "5 " with its trailing space. The blank entry
-                ' has empty text and yields an empty string.
-                Return Me.cboSeikyuKbn.Text.Split(CChar(":"))(0)
+                ' Takes everything before the first colon of the display text, without the
+                ' padding. The entry "5 :N" yields "5". The blank entry has empty text and
+                ' yields an empty string.
+                Return Me.cboSeikyuKbn.Text.Split(CChar(":"))(0).Trim()
             End If
         End Get
         Set(ByVal value As String)
             Dim tempSeikyuKbn As ZaiFwSeikyuKbnData = Me.dtComboItem.FirstOrDefault(Function(x) x.Code.ToString() = value)
             If tempSeikyuKbn Is Nothing Then
-                Me.cboSeikyuKbn.SelectedItem.Value = Nothing
+                Me.cboSeikyuKbn.SelectedIndex = 0
             Else
-                Me.cboSeikyuKbn.SelectedItem.Value = tempSeikyuKbn.SeikyuKbn
+                Dim targetIndex As Integer = Me.cboSeikyuKbn.FindString(String.Format("{0,-2}:", tempSeikyuKbn.Code), 0, TargetMember.Text)
+                Me.cboSeikyuKbn.SelectedIndex = If(targetIndex = -1, 0, targetIndex)
             End If
         End Set
     End Property
@@ -291,11 +290,13 @@ Public Class ZaiFwSeikyuKbnComboEditor
         End Get
         Set(ByVal value As Boolean)
             ' The list is reloaded only on a real change, and it reuses the basic info already
-            ' held. Only GetDBtoGuideData fetches that info, so the list must have been loaded at
-            ' least once before this can reload it.
+            ' held. Only GetDBtoGuideData fetches that info, so before the first load the flag is
+            ' only stored and used when that load runs.
             If Me.m_IsMaster <> value Then
                 Me.m_IsMaster = value
-                RefreshSeikyuKbnData()
+                If Me.m_BasicInfo IsNot Nothing Then
+                    RefreshSeikyuKbnData()
+                End If
             End If
         End Set
     End Property
@@ -574,8 +575,7 @@ Public Class ZaiFwSeikyuKbnComboEditor
         If Me.cboSeikyuKbn.SelectedItem Is Nothing Then
             Return String.Empty
         Else
-            ' Same result as the Text getter: the selected SeikyuKbn, or an empty string for the
-            ' blank entry.
+            ' Returns the selected SeikyuKbn, or an empty string for the blank entry.
             Return Me.cboSeikyuKbn.SelectedItem.Value.ToString()
         End If
 
@@ -583,8 +583,7 @@ Public Class ZaiFwSeikyuKbnComboEditor
 
     ' 請求区分コードの取得
     Public Function GetSeikyuCode() As String
-        ' Derived from the display text, so a one-character code comes back with its padding
-        ' space.
+        ' Derived from the display text, with the padding space removed.
         Return Me.Code
 
     End Function
@@ -717,7 +716,7 @@ Public Class ZaiFwSeikyuKbnComboEditor
                 ' DBValue both depend on this exact text form.
                 wkidx = Me.cboSeikyuKbn.Items.Add(New ComboItem(String.Format("{0,-2}:{1}", Me.dtComboItem(i).Code, If(Me.m_IsMaster, Me.dtComboItem(i).MasterHyojiName, Me.dtComboItem(i).HyojiName))))
                 ' Value holds SeikyuKbn, which is kept separate from the Code shown in the text.
-                ' Text and GetSeikyuKbn return this field.
+                ' GetSeikyuKbn returns this field.
                 CType(Me.cboSeikyuKbn.Items(wkidx), ComboItem).Value = Me.dtComboItem(i).SeikyuKbn
             End If
         Next
