@@ -123,7 +123,7 @@ Partial Public Class ZaiFwShiwakeFilterControl
   ''' フィルタを取得または設定します。
   ''' </summary>
   ''' <remarks></remarks>
-  <DefaultValue("：")>
+  <DefaultValue("")>
   <Description("データセットに対してのフィルタを設定します。")>
   <Category("Jalnorex")>
   Public Property Filtter As String = ""
@@ -399,7 +399,7 @@ Partial Public Class ZaiFwShiwakeFilterControl
         '念のため、セットされているデータセットに対してフィルタ設定
         If Filtter.Trim <> String.Empty Then
           If dataview.RowFilter.Trim <> String.Empty Then
-            dataview.RowFilter &= " AND " & Filtter
+            dataview.RowFilter = "(" & dataview.RowFilter & ") AND (" & Filtter & ")"
           Else
             dataview.RowFilter = Filtter
           End If
