@@ -246,9 +246,9 @@ Public Class ZaiFwShiwakeFilterPanel
     ''' </summary>
     Private Sub SetEnabledAllControl()
         For Each ctrl As Control In Me.Controls
-            ' This is an exact type match, so subclasses of ZaiFwShiwakeFilterControl are skipped,
-            ' unlike the TypeOf checks elsewhere.
-            If ctrl.GetType Is GetType(ZaiFwShiwakeFilterControl) Then
+            ' This is a TypeOf check, so subclasses of ZaiFwShiwakeFilterControl are included,
+            ' like the TypeOf checks elsewhere.
+            If TypeOf ctrl Is ZaiFwShiwakeFilterControl Then
                 SetEnabledControl(DirectCast(ctrl, ZaiFwShiwakeFilterControl))
             End If
         Next
