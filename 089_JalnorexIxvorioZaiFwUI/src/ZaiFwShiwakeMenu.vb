@@ -947,13 +947,28 @@ Partial Public Class ZaiFwShiwakeMenu
         For Each mnuData As MenuData In m_MenuList
             ' A disabled parent contributes its whole subtree, even children that are still
             ' enabled.
-            If Not mnuData.MenuItem.Enabled Then
+            If Not mnuData.MenuItem.Enabled AndAlso Not HasDisabledAncestor(mnuData.MenuItem) Then
                 idList.Add(mnuData.MenuID)
                 '下位メニュー
                 SetChildItemMenuIDList(idList, mnuData.MenuItem.MenuItems)
             End If
         Next
         Return idList
+    End Function
+
+    ''' <summary>
+    ''' 上位メニューに無効なものがあるか判定
+    ''' </summary>
+    ''' <param name="item">メニューアイテム</param>
+    ''' <returns>無効な上位メニューがある場合True</returns>
+    ''' <remarks></remarks>
+    Private Function HasDisabledAncestor(ByVal item As MenuItem) As Boolean
+        Dim p As MenuItem = TryCast(item.Parent, MenuItem)
+        While p IsNot Nothing
+            If Not p.Enabled Then Return True
+            p = TryCast(p.Parent, MenuItem)
+        End While
+        Return False
     End Function
 
     ''' <summary>
