@@ -267,8 +267,8 @@ Public Class ZaiFwSlipSearch
         '日付(至)月指定値が処理対象期間内かどうか判定
         If kiTsukisuFrom > toMonthTsukisu Then
             ShowMessage(Me.UserContext, "Zai_Err_SyoriTsukiHanni", "", "", "", "", "", "")
-            txtFromMonth.SetError()
-            txtFromMonth.Focus()
+            txtToMonth.SetError()
+            txtToMonth.Focus()
 
             HasErrorData = True
             Exit Function
