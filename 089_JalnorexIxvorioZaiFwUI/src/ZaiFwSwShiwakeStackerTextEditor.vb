@@ -442,7 +442,7 @@ Public Partial Class ZaiFwSwShiwakeStackerTextEditor
         RaiseEvent KeyExit(Me, e)
     End Sub
 
-    Private Sub txtShiwakeStacker_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtShiwakeStacker_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtShiwakeStacker.KeyPress
         RaiseEvent KeyPress(Me, e)
     End Sub
 
