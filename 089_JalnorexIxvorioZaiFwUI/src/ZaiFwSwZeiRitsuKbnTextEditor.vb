@@ -226,9 +226,9 @@ Public Class ZaiFwSwZeiRitsuKbnTextEditor
     Public Function GetZeiRitsu() As Decimal
         Dim Zeiritsu As Decimal = -1
 
-        ' Text must hold a number here. CInt of an empty box throws. A code with no row returns
-        ' -1.
-        Dim ZeiritsuListRow As ZaiFwZeiritsuListData = m_ParentForm.ShohizeiGuide.GetZeiritsuInputNoSelectRow(CInt(txtZeiRitsuKbn.Text))
+        ' Text must hold a number here. An empty box looks up -1 instead of parsing. A code with no
+        ' row returns -1.
+        Dim ZeiritsuListRow As ZaiFwZeiritsuListData = m_ParentForm.ShohizeiGuide.GetZeiritsuInputNoSelectRow(If(txtZeiRitsuKbn.Text = "", -1, CInt(txtZeiRitsuKbn.Text)))
 
         If ZeiritsuListRow IsNot Nothing Then
             Zeiritsu = ZeiritsuListRow.Zeiritsu
