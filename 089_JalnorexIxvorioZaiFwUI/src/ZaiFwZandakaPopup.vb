@@ -124,12 +124,17 @@ Public Class ZaiFwZandakaPopup
     Private Sub SetFontSize(ByVal objLabel As Label, ByVal maxLength As Integer)
         ' The unit changes to pixels: the control's font size times the fit ratio. With a ratio of
         ' 0.8 and a 9 pt control font, the label gets 7.2 px.
-        objLabel.Font = New Font(objLabel.Font.FontFamily, Me.Font.Size * CalcFontSize(maxLength, objLabel.Size, objLabel.CreateGraphics()), objLabel.Font.Style, GraphicsUnit.Pixel)
+        Using g As System.Drawing.Graphics = objLabel.CreateGraphics()
+            objLabel.Font = New Font(objLabel.Font.FontFamily, Me.Font.Size * CalcFontSize(maxLength, objLabel.Size, g), objLabel.Font.Style, GraphicsUnit.Pixel)
+        End Using
     End Sub
     Private Function CalcFontSize(ByVal maxLength As Integer, ByVal size As System.Drawing.Size, ByVal g As System.Drawing.Graphics) As Single
         ' Fits maxLength asterisks into the label. The smaller ratio wins, so the text fits both
         ' width and height.
-        Dim fontSize As Drawing.SizeF = g.MeasureString(New String("*"c, maxLength), New Font(Me.Font.Name, Me.Font.Size))
+        Dim fontSize As Drawing.SizeF
+        Using measureFont As New Font(Me.Font.Name, Me.Font.Size)
+            fontSize = g.MeasureString(New String("*"c, maxLength), measureFont)
+        End Using
         Dim widthSize As Single = size.Width / fontSize.Width
         Dim heightSize As Single = size.Height / fontSize.Height
         If widthSize < heightSize Then
@@ -235,7 +240,9 @@ Public Class ZaiFwZandakaPopup
                             textLeft = ((Me.Size.Width - 2) - (textWidth * widthSize)) / 2 / widthSize + 1
                     End Select
                     .TextRenderingHint = System.Drawing.Text.TextRenderingHint.SystemDefault
-                    .DrawString(Me.Text, Me.Font, New Drawing.SolidBrush(Me.ForeColor), textLeft, 1)
+                    Using textBrush As New Drawing.SolidBrush(Me.ForeColor)
+                        .DrawString(Me.Text, Me.Font, textBrush, textLeft, 1)
+                    End Using
                     .ResetTransform()
                 End With
             End If
