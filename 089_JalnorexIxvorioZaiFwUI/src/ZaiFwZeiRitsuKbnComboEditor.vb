@@ -510,14 +510,14 @@ Public Class ZaiFwZeiRitsuKbnComboEditor
     Public Function GetZeiRitsu() As Decimal
         Dim i As Integer
         ' -1 is returned when nothing is selected, when the blank entry is selected, or when no
-        ' list entry has a ZeiritsuInputNo equal to the selected Value.
+        ' list entry has a ZeiritsuKbn equal to the selected Value.
         Dim ResultZeirihy As Decimal = -1
 
         If Me.SelectedItem IsNot Nothing Then
             ' The blank entry has empty content, so it never yields a rate.
             If Not CStr(Me.SelectedItem.Content).Equals("") Then
                 For i = 0 To m_GetZeiRitsuList.Length - 1
-                    If m_GetZeiRitsuList(i).ZeiritsuInputNo = NStr(Me.SelectedItem.Value) Then
+                    If m_GetZeiRitsuList(i).ZeiritsuKbn = NStr(Me.SelectedItem.Value) Then
                         ResultZeirihy = m_GetZeiRitsuList(i).Zeiritsu
                         Exit For
                     End If
@@ -535,9 +535,9 @@ Public Class ZaiFwZeiRitsuKbnComboEditor
         ' Value.
         Dim ResultZeirituList As ZaiFwZeiritsuListData = Nothing
 
-        If Me.SelectedItem IsNot Nothing Then
+        If Me.SelectedItem IsNot Nothing AndAlso m_GetZeiRitsuList IsNot Nothing Then
             For i = 0 To m_GetZeiRitsuList.Length - 1
-                If CStr(Me.SelectedItem.Value).Equals(m_GetZeiRitsuList(i).ZeiritsuInputNo) Then
+                If CStr(Me.SelectedItem.Value).Equals(m_GetZeiRitsuList(i).ZeiritsuKbn) Then
                     ResultZeirituList = m_GetZeiRitsuList(i)
                     Exit For
                 End If
