@@ -174,7 +174,8 @@ Partial Public Class ZaiFwZoomPictuerBox
         Set(value As Color)
             ' DrawData holds pen references, so the rectangles are rebuilt to pick up the new
             ' pen.
-            m_AmountPen = New Pen(value, 2)
+            m_AmountPen.Dispose()
+            m_AmountPen = New Pen(value, m_PenWidth)
             SetAnalysisPosition()
             Me.Invalidate()
         End Set
@@ -188,7 +189,8 @@ Partial Public Class ZaiFwZoomPictuerBox
     <Browsable(False)>
     Public Property InvoiceNumberAnalysisPenColor As Color
         Set(value As Color)
-            m_invoiceNumberPen = New Pen(value, 2)
+            m_invoiceNumberPen.Dispose()
+            m_invoiceNumberPen = New Pen(value, m_PenWidth)
             SetAnalysisPosition()
             Me.Invalidate()
         End Set
@@ -464,9 +466,11 @@ Partial Public Class ZaiFwZoomPictuerBox
 
             If _imageFiles.Count > 1 Then
                 'ページ数表示
-                e.Graphics.DrawString("( " & Page.ToString & " / " & _
-                    ImageFiles.Count.ToString & " )", New Font("MS UI Gothic", 9, FontStyle.Bold), _
-                    New SolidBrush(Color.Black), 0, 0)
+                Using pageFont As New Font("MS UI Gothic", 9, FontStyle.Bold), pageBrush As New SolidBrush(Color.Black)
+                    e.Graphics.DrawString("( " & Page.ToString & " / " & _
+                        ImageFiles.Count.ToString & " )", pageFont, _
+                        pageBrush, 0, 0)
+                End Using
 
                 Dim offsetX As Integer = (Me.Width - textWidth) / 2
 
@@ -580,17 +584,15 @@ Partial Public Class ZaiFwZoomPictuerBox
                     RemoveHandler ownerForm.KeyUp, AddressOf ZaiFwPictuerBoxEx_KeyUp
                     RemoveHandler ownerForm.KeyDown, AddressOf ZaiFwPictuerBoxEx_KeyDown
                     If ownerForm.GetType Is GetType(frmZaiFwVoucherImage) Then
-                        Using frm As frmZaiFwVoucherImage = CType(ownerForm, frmZaiFwVoucherImage)
+                        Dim frm As frmZaiFwVoucherImage = CType(ownerForm, frmZaiFwVoucherImage)
 
-                            ' The owner-of-owner handlers are removed only when
-                            ' SetOwnerFormEvent added them.
-                            If frm.MyOwner IsNot Nothing AndAlso isOwerFormEventHook Then
-                                isOwerFormEventHook = False
-                                RemoveHandler frm.MyOwner.KeyUp, AddressOf ZaiFwPictuerBoxEx_KeyUp
-                                RemoveHandler frm.MyOwner.KeyDown, AddressOf ZaiFwPictuerBoxEx_KeyDown
-                            End If
-
-                        End Using
+                        ' The owner-of-owner handlers are removed only when
+                        ' SetOwnerFormEvent added them.
+                        If frm.MyOwner IsNot Nothing AndAlso isOwerFormEventHook Then
+                            isOwerFormEventHook = False
+                            RemoveHandler frm.MyOwner.KeyUp, AddressOf ZaiFwPictuerBoxEx_KeyUp
+                            RemoveHandler frm.MyOwner.KeyDown, AddressOf ZaiFwPictuerBoxEx_KeyDown
+                        End If
                     End If
                 End If
 
@@ -665,6 +667,11 @@ Partial Public Class ZaiFwZoomPictuerBox
     ''' instead.
     ''' </summary>
     Private Sub SetAnalysisPosition()
+        For Each drawList As List(Of DrawData) In drawAnalysisRectangle.Values
+            For Each item As DrawData In drawList
+                item.AnalysisPen.Dispose()
+            Next
+        Next
         drawAnalysisRectangle.Clear()
         For position = 0 To m_AnalysisPosition.Count - 1
             Dim line As String = m_AnalysisPosition(position)
@@ -687,7 +694,7 @@ Partial Public Class ZaiFwZoomPictuerBox
                         ' as the zero-based page. With a page field, only entries for the page
                         ' on screen are kept, stored under _page - 1.
                         Dim pageIndex As Integer = position
-                        If positions.Length = positionColumnLength AndAlso _page > 0 Then
+                        If positions.Length = positionColumnLength AndAlso _page > 0 AndAlso Not isContinue Then
                             '表示中のページのみを解析結果に設定する
                             If CInt(positions(PositionColumn.Page)) <> _page Then
                                 isContinue = True
@@ -728,6 +735,7 @@ Partial Public Class ZaiFwZoomPictuerBox
                                     analysisPen = m_AmountPen
                                     analysisPen.DashStyle = DashStyle.Solid
                             End Select
+                            analysisPen = CType(analysisPen.Clone(), Pen)
 
                             If drawAnalysisRectangle.ContainsKey(pageIndex) Then
 
@@ -803,6 +811,7 @@ Partial Public Class ZaiFwZoomPictuerBox
                     Dim fltRatio As Single = intXWork / objSizeF.Width  '取り敢えず横幅に合わす
                     fltRatio *= 100 / 60   'ちょっと大きめに調整
 
+                    objFont.Dispose()
                     objFont = New Font("MS UI Gothic", intSize * fltRatio, FontStyle.Bold)
                     objSizeF = g.MeasureString(strWork, objFont)
                     Dim fltXStart As Single = intXStart + (intXWork - objSizeF.Width) / 2
@@ -811,6 +820,7 @@ Partial Public Class ZaiFwZoomPictuerBox
                     Using objBrush As New SolidBrush(Color.Red)
                         g.DrawString(strWork, objFont, objBrush, fltXStart, fltYStart)
                     End Using
+                    objFont.Dispose()
                 End If
             End Using
         End If
