@@ -44,7 +44,7 @@ Public Class frmZaiFwClipNote
     Private m_Text As String = ""
     Private m_HagasuFlg As Boolean = False
 
-    <ComponentModel.DefaultValue(GetType(Fw.Data.ZaiFwConst.ClipNoteColorType), "Blue)"), _
+    <ComponentModel.DefaultValue(GetType(Fw.Data.ZaiFwConst.ClipNoteColorType), "Blue"), _
     ComponentModel.Category("Jalnorex"), _
     ComponentModel.Description("バックカラーの色を指定します。")> _
     Public Property BackColorMode() As Zai.Fw.Data.ZaiFwConst.ClipNoteColorType
