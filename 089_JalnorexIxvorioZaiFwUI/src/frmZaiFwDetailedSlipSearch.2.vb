@@ -138,6 +138,11 @@ Partial Public Class frmZaiFwDetailedSlipSearch
         If _TargetDate < #10/1/2023# Then
             gpbTokurei.Enabled = False
         End If
+
+        '制御にかかっている場合は特例の空白を選択
+        If gpbTokurei.Enabled = False Then
+            cmbTokurei.SelectedIndex = 0
+        End If
     End Sub
 
     ''' <summary>
