@@ -121,8 +121,8 @@ Partial Public Class frmZaiFwDetailedSlipSearch
             m_SlipSearch.TokureiName = String.Empty
         Else
             ' Each item is "key:name", so the name comes out of text(1). Example: "3:Name" gives
-            ' "Name". A name with its own colon keeps only the part before that colon.
-            Dim text As String() = cmbTokurei.SelectedItem.Content.ToString().Split(":"c)
+            ' "Name". A name with its own colon is kept whole.
+            Dim text As String() = cmbTokurei.SelectedItem.Content.ToString().Split(New Char() {":"c}, 2)
             Dim key As String = text(0)
             ' The unset row and the other row store their key (" " or "*") instead of a name, so
             ' these two can be told apart from real measure names.
