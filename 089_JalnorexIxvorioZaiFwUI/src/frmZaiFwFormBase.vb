@@ -311,6 +311,7 @@ Public Class frmZaiFwFormBase
             ' it closes.
             Me.Hide()
             CloseMe()
+            Exit Sub
         End If
 
         ' Shown only when UseProgress is set before Load runs. It is closed again in OnLoad
@@ -610,6 +611,7 @@ Public Class frmZaiFwFormBase
     Public Sub ShowProgress(ByVal Title As String, ByVal Message As String)
 
         'プログレスバーを生成
+        CloseProgress()
         Me.myProgress = New JalnorexProgressDialog
 
         '色々な設定（プロパティ）
