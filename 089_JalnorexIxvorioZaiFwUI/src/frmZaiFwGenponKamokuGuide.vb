@@ -485,6 +485,9 @@ Public Class frmZaiFwGenponKamokuGuide
                 End If
             End If
         Next
+        If Not ret Then
+            GuideView.RowFilter = InitialFilter
+        End If
         If DgdGuide IsNot Nothing Then
             DgdGuide.Redraw = True
         End If
