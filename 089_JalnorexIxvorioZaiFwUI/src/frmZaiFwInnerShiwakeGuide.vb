@@ -156,8 +156,14 @@ Public Class frmZaiFwInnerShiwakeGuide
                         .Item(4, i).Value = Shiwakeds(i).Nen
                         .Item(5, i).Value = Shiwakeds(i).Tsuki
                     Else
-                        ' On this path only the background changes. Cell values are not written.
+                        ' On this path the background changes and the cell values are cleared.
                         .Rows(i).BackColor = Color.LightGray
+                        .Item(0, i).Value = Nothing
+                        .Item(1, i).Value = Nothing
+                        .Item(2, i).Value = Nothing
+                        .Item(3, i).Value = Nothing
+                        .Item(4, i).Value = Nothing
+                        .Item(5, i).Value = Nothing
                     End If
                 End If
                 ' Column 1 is centered on every row, including blanked ones.
