@@ -885,8 +885,8 @@ Public Class frmZaiFwKamokuTaikeiList
         End If
 
         Try
-            ' This local gateway shadows the field of the same name.
-            Dim MyGW As New ZaiFwKamokuTaikeiLogicGW
+            ' This local refers to the form's gateway field of the same name.
+            Dim MyGW As ZaiFwKamokuTaikeiLogicGW = Me.MyGW
 
             '更新処理実行
             If Me.m_KyotsuMasterMenu = True Then
