@@ -113,7 +113,7 @@ Partial Class frmZaiFwKamokuTaikeiMenu
         Me.btnKoteiHiritsuInput.MenuNumber = "04"
         Me.btnKoteiHiritsuInput.Name = "btnKoteiHiritsuInput"
         Me.btnKoteiHiritsuInput.Size = New System.Drawing.Size(264, 28)
-        Me.btnKoteiHiritsuInput.TabIndex = 3
+        Me.btnKoteiHiritsuInput.TabIndex = 2
         Me.btnKoteiHiritsuInput.Text = " 04 固定費比率登録・訂正"
         Me.btnKoteiHiritsuInput.UseHotTracking = Infragistics.Win.DefaultableBoolean.[True]
         '
@@ -130,7 +130,7 @@ Partial Class frmZaiFwKamokuTaikeiMenu
         Me.btnSyuturyokuSetteiInput.MenuNumber = "05"
         Me.btnSyuturyokuSetteiInput.Name = "btnSyuturyokuSetteiInput"
         Me.btnSyuturyokuSetteiInput.Size = New System.Drawing.Size(264, 28)
-        Me.btnSyuturyokuSetteiInput.TabIndex = 2
+        Me.btnSyuturyokuSetteiInput.TabIndex = 3
         Me.btnSyuturyokuSetteiInput.Text = " 05 詳細出力設定登録・訂正"
         Me.btnSyuturyokuSetteiInput.UseHotTracking = Infragistics.Win.DefaultableBoolean.[True]
         '
