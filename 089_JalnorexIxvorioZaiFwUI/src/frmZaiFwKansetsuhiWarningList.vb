@@ -233,7 +233,7 @@ Public Class frmZaiFwKansetsuhiWarningList
                   .Cells(4, rowIdx).Value = row.Tsuki                '月(間接費発生)
                   .Cells(5, rowIdx).Value = row.KamokuCodeChar       '科目コード
                   .Cells(6, rowIdx).Value = row.HyojiName            '科目名
-                  clipBorddata.AppendFormat("{7}{0}{7}{1}{7}{2}{7}{3}{6}", row.BumonCode, row.BumonName, row.KiKbn, row.Tsuki, row.KamokuCodeChar, row.HyojiName, Constants.vbCrLf, Constants.vbTab)
+                  clipBorddata.AppendFormat("{7}{0}{7}{1}{7}{2}{7}{3}{7}{4}{7}{5}{6}", row.BumonCode, row.BumonName, row.KiKbn, row.Tsuki, row.KamokuCodeChar, row.HyojiName, Constants.vbCrLf, Constants.vbTab)
                Case "1"
                   Me.shtWarningList.Controller.SetCellBackColor(New GrapeCity.Win.ElTabelle.Position(0, rowIdx), colorPattern1)
                   .Cells(1, rowIdx).Value = row.BumonCode            '部門コード（配賦）
