@@ -413,7 +413,10 @@ Partial Public Class frmZaiFwMenu
 
 			'各タブの設定呼び出し
 			Me.SetMenuButtonData(Me.m_MenuPageJizenToroku)
+			Me.SetMenuButtonData(Me.m_MenuPageShiwakeInputGetsuji)
 			Me.SetMenuButtonData(Me.m_MenuPagePckaikei)
+			Me.SetMenuButtonData(Me.m_MenuPageKeieiBunseki)
+			Me.SetMenuButtonData(Me.m_MenuPageBumonKanri)
 			Me.SetMenuButtonData(Me.m_MenuPageTokubetsu)
 
 			'メニューボタン処理
