@@ -406,10 +406,13 @@ Partial Public Class frmZaiFwMenu
             holder.GeneralData.Add("0")
 
             ' The context must be switched before Open so the opened form receives the consumption
-            ' tax context. It is set back to ZaiUserContext on the next line.
+            ' tax context. It is set back to ZaiUserContext in the Finally block.
             Me.UserContext = ShzUserContext
-            FormController.Instance.Open(FormName, Me, holder)
-            Me.UserContext = ZaiUserContext
+            Try
+                FormController.Instance.Open(FormName, Me, holder)
+            Finally
+                Me.UserContext = ZaiUserContext
+            End Try
         Catch ex As Exception
             'コードの動作中にエラーが発生した場合のエラー処理
             'エラーメッセージを表示する
@@ -526,8 +529,11 @@ Partial Public Class frmZaiFwMenu
             ' Set before Open so the form reads individual-settlement data, then restored to
             ' ZaiUserContext.
             Me.UserContext = KojUserContext
-            FormController.Instance.Open("frmKojZaiInyoShiji", Me, holder)
-            Me.UserContext = ZaiUserContext
+            Try
+                FormController.Instance.Open("frmKojZaiInyoShiji", Me, holder)
+            Finally
+                Me.UserContext = ZaiUserContext
+            End Try
         Catch ex As Exception
             UIUtil.ShowErrorMessage("個人決算計算処理ボタン押下時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
