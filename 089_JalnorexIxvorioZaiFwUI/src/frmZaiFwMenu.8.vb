@@ -288,7 +288,7 @@ Partial Public Class frmZaiFwMenu
             ' A call within a minute of the last query returns False without querying and leaves
             ' the panel as last set.
             Dim span As TimeSpan = Now() - BunsanShiwakeLastCehckTime
-            If span.Minutes < 1 Then
+            If span.TotalMinutes < 1 Then
                 Return False
             End If
         End If
