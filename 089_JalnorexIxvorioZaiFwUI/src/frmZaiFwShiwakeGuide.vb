@@ -25,6 +25,12 @@ Public Class frmZaiFwShiwakeGuide
     Private Shiwakeds As List(Of ZaiShiwakeMaisuData)
 
     ''' <summary>
+    ''' 親フォームと共有している仕訳枚数データ
+    ''' </summary>
+    ''' <remarks></remarks>
+    Private m_SharedShiwakeds As List(Of ZaiShiwakeMaisuData)
+
+    ''' <summary>
     ''' メインデータ
     ''' </summary>
     ''' <remarks></remarks>
@@ -241,6 +247,7 @@ Public Class frmZaiFwShiwakeGuide
             End If
             ' This is the parent's list itself, not a copy, so both refer to the same instance.
             Me.Shiwakeds = CType(Me.ParentForm, IZaiFwBaseDataInterface).IZaiFwBaseData.IShiwakeMaisuData
+            Me.m_SharedShiwakeds = Me.Shiwakeds
         Else
             Me.m_TsukisuExpansionData = New ServiceGateway.ZaiFwTsukisuCalcLogicGW().GetTsukiInfoEx(Me.UserContext, 1)
             Me.Shiwakeds = New List(Of ZaiShiwakeMaisuData)(New ServiceGateway.ZaiFwShiwakeLogicGW().GetShiwakeMaisuCount(Me.UserContext, Me.m_TsukisuExpansionData))
@@ -437,10 +444,11 @@ Public Class frmZaiFwShiwakeGuide
     ''' <remarks></remarks>
     Private Sub frmZaiFwShiwakeGuide_Disposed(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Disposed
         Try
-            If Me.Shiwakeds IsNot Nothing Then
+            If Me.Shiwakeds IsNot Nothing AndAlso Me.Shiwakeds IsNot Me.m_SharedShiwakeds Then
                 Me.Shiwakeds.Clear()
             End If
             Me.Shiwakeds = Nothing
+            Me.m_SharedShiwakeds = Nothing
             If Me.Guideds IsNot Nothing Then
                 Me.Guideds.Dispose()
             End If
