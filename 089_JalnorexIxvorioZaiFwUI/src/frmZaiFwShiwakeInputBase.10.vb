@@ -602,7 +602,7 @@ Partial Public Class frmZaiFwShiwakeInputBase
                 If findP < selectPos Then
                   If selectPos >= findP AndAlso selectPos <= findP + length Then
                     'キャレットがトークン上にある場合はカット分カーソルを調整
-                    delCnt += selectPos - startP
+                    delCnt += selectPos - findP
                   Else
                     delCnt += length
                   End If
