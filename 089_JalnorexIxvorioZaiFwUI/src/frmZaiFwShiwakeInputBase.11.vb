@@ -389,10 +389,11 @@ Partial Public Class frmZaiFwShiwakeInputBase
 
             Try
                 'エッサムID取得処理
-                If Not jalnorexIDThread Is Nothing Then
+                Dim loginThread = jalnorexIDThread
+                If Not loginThread Is Nothing Then
                     ' Blocks the calling thread until the background login has written
                     ' IsInvalidJalnorexID, so the status codes below are final.
-                    jalnorexIDThread.Join()
+                    loginThread.Join()
                     jalnorexIDThread = Nothing
                 End If
 
