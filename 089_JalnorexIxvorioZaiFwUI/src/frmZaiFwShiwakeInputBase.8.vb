@@ -150,7 +150,7 @@ Partial Public Class frmZaiFwShiwakeInputBase
             ' The integer part gets group separators and the fraction is kept exactly as typed.
             ' The dot is a literal, so it always appears. With a comma culture, "1234567.5" shows
             ' as "1,234,567.5" and "1234" as "1,234.".
-            lblCalculatorDisplayKingaku.Text = String.Format("{0:#,##0}.{1}", NullReplace.NDec(splitText(0)), If(splitText.Length > 1, splitText(1), ""))
+            lblCalculatorDisplayKingaku.Text = If(splitText(0).TrimStart().StartsWith("-") AndAlso NullReplace.NDec(splitText(0)) = 0D, "-", "") & String.Format("{0:#,##0}.{1}", NullReplace.NDec(splitText(0)), If(splitText.Length > 1, splitText(1), ""))
 
         Catch ex As Exception
         End Try
