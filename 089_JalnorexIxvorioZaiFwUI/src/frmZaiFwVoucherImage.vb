@@ -129,17 +129,19 @@ Public Class frmZaiFwVoucherImage
     ''' <remarks></remarks>
     Private Sub frmZaiFwVoucherImage_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            ' The taskbar ID is set only for a FormBase owner. The guide lookup below casts the
-            ' owner to FormBase without checking, so any other owner ends in the error message
-            ' below.
+            ' The taskbar ID is set only for a FormBase owner. The guide lookup below is also
+            ' done only for a FormBase owner; any other owner uses the default placement.
             If TypeOf Me.Owner Is FormBase Then
                 UIUtil.SetTaskBarID(Me, DirectCast(Me.Owner, FormBase).UserContext, Nothing)
             End If
             'ガイド情報の取得
-            Dim ZaiFwGuideInfo As GuideInfoData = _
+            Dim ZaiFwGuideInfo As GuideInfoData = Nothing
+            If TypeOf Me.Owner Is FormBase Then
+                ZaiFwGuideInfo = _
                 GuideController.Instance.GetGuideInfo(DirectCast(Me.Owner, FormBase).FormID, _
                                                       DirectCast(Me.Owner, FormBase).HelpID, _
                                                       "frmZaiFwVoucherImage")
+            End If
             'モニタ画面情報
             Dim monitorWorkArea = MonitorController.GetNearestMonitor(Me.Owner).WorkingArea
 
@@ -205,6 +207,7 @@ Public Class frmZaiFwVoucherImage
     Private Sub frmZaiFwVoucherImage_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Try
             'ガイド情報の操作
+            If Not TypeOf Me.Owner Is FormBase Then Exit Sub
             Dim ZaiFwGuideInfo As New GuideInfoData
             ' FormID, HelpID and the control name "frmZaiFwVoucherImage" must match the lookup in
             ' Load, or the saved placement is never found.
