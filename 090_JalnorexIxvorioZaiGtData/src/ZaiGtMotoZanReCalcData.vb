@@ -286,23 +286,22 @@ Public Class ZaiGtMotoZanReCalcData
 #Region "Dispose処理"
 
     ''' <summary>
-    ''' Disposes all ten held sets in turn with no null check. Every one must be assigned before
-    ''' this is called; otherwise a NullReferenceException ends the call and the sets after it
-    ''' are left undisposed.
+    ''' Disposes each of the ten held sets in turn. A set that has not been assigned is
+    ''' skipped, and the sets after it are still disposed.
     ''' </summary>
     Public Overloads Sub Dispose()
 
         '' Disposeの処理
-        Me.m_MotochoBeforeDs.Dispose()
-        Me.m_MotochoAfterDs.Dispose()
-        Me.m_TanitsuBeforeDs.Dispose()
-        Me.m_TanitsuAfterDs.Dispose()
-        Me.m_KomonsakiInfoDs.Dispose()
-        Me.m_BasicInfoDs.Dispose()
-        Me.m_KamokuDs.Dispose()
-        Me.m_KazeiKbnDs.Dispose()
-        Me.m_ZeiritsuDs.Dispose()
-        Me.m_YosoShikibetsuDs.Dispose()
+        If Me.m_MotochoBeforeDs IsNot Nothing Then Me.m_MotochoBeforeDs.Dispose()
+        If Me.m_MotochoAfterDs IsNot Nothing Then Me.m_MotochoAfterDs.Dispose()
+        If Me.m_TanitsuBeforeDs IsNot Nothing Then Me.m_TanitsuBeforeDs.Dispose()
+        If Me.m_TanitsuAfterDs IsNot Nothing Then Me.m_TanitsuAfterDs.Dispose()
+        If Me.m_KomonsakiInfoDs IsNot Nothing Then Me.m_KomonsakiInfoDs.Dispose()
+        If Me.m_BasicInfoDs IsNot Nothing Then Me.m_BasicInfoDs.Dispose()
+        If Me.m_KamokuDs IsNot Nothing Then Me.m_KamokuDs.Dispose()
+        If Me.m_KazeiKbnDs IsNot Nothing Then Me.m_KazeiKbnDs.Dispose()
+        If Me.m_ZeiritsuDs IsNot Nothing Then Me.m_ZeiritsuDs.Dispose()
+        If Me.m_YosoShikibetsuDs IsNot Nothing Then Me.m_YosoShikibetsuDs.Dispose()
 
     End Sub
 
