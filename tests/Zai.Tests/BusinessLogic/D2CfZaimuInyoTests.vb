@@ -94,6 +94,33 @@ Namespace BusinessLogic
             End Try
         End Sub
 
+        ''' <summary>
+        ''' The settings that still name a sub-account of an account with none (the seeded client's first two settings of
+        ''' 営業収入: 売上高 and 売掛金, each given sub-account 1) both lose it as the data is taken in, not only the first.
+        ''' The settings are put back and the cash-flow rows removed at the end.
+        ''' </summary>
+        <Fact>
+        Public Sub EverySettingLosesTheSubAccountItsAccountNoLongerUses()
+            Dim context As New UserContextData() With {.JimushoID = JimushoID, .SubSystemID = "Zai"}
+            context.User.UserID = "zai01"
+            context.Komonsaki.NaibuID = 1
+            context.Komonsaki.FromJigyoNendo = #4/1/2026#
+            context.Komonsaki.ToJigyoNendo = #3/31/2027#
+            context.Komonsaki.ShimebiMonth = 3
+            context.Komonsaki.ShimebiDay = 31
+            Db.Exec("UPDATE M_ZaiCFKamokuInyoSettei SET HojoNaibuID = 1 WHERE JimushoID = '0001' AND NaibuID = 1 AND CFKamokuNaibuID = 2 AND Renban IN (1, 2)")
+            Try
+                Call New ZaiCfZaimuInyoLogic().ZaiDataInyo(context, 1, 1)
+
+                Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM M_ZaiCFKamokuInyoSettei WHERE JimushoID = '0001' AND NaibuID = 1 AND CFKamokuNaibuID = 2 AND Renban IN (1, 2) AND HojoNaibuID IS NOT NULL")))
+            Finally
+                Db.Exec("UPDATE M_ZaiCFKamokuInyoSettei SET HojoNaibuID = NULL WHERE JimushoID = '0001' AND NaibuID = 1 AND CFKamokuNaibuID = 2 AND Renban IN (1, 2)")
+                Call New ZaiCfCfZaimuZandakaDac().DeleteInfoKikbnBetsuCfZaimuZandaka(JimushoID, 1, Cf.Data.ZaiCfConst.kikbn.futsuKi)
+                Call New ZaiCFKanjoKamokuDac().DeleteInfo(JimushoID, 1)
+                Call New ZaiCFHojoKamokuDac().DeleteInfo(JimushoID, 1)
+            End Try
+        End Sub
+
     End Class
 
 End Namespace
