@@ -154,6 +154,32 @@ Public Class BPjJobTests
         Assert.Matches(New System.Text.RegularExpressions.Regex(" HasseiKin1: 8,800\r?$", System.Text.RegularExpressions.RegexOptions.Multiline), text)
     End Sub
 
+    ''' <summary>The project profit-and-loss sheet with a total on its cost table: its user's line 2 of report 1, table 5, the
+    ''' total 材料費 that 811 totals into, prints with the seed's line of 811 (the seeded client names no indirect-cost
+    ''' output totals, RangePjKansetsuhiOutput). The line is removed at the end.</summary>
+    <Fact>
+    Public Sub SonnekiOutputPrintsACostTableHoldingATotal()
+        Dim job As New BMenuJob(Function(f) False)
+        Dim reports As String() = Nothing
+        Try
+            WithProject(True, Sub()
+                                  Db.Exec("INSERT INTO M_ZaiChohyoOrder (JimushoID, NaibuID, ChohyoNumber, HyoKbn, Renban, UchiwakeNumber, NameKbn, SeifuKbn, NameKakkoKbn, KingakuKakkoKbn, KasenKbn, HasseiHyogenKbn, ZeroOutputKbn, CodeOutputKbn, KingakuOutputKbn, HaichiKbn, TokushuLineKbn, TitleNumberingKbn, NameOutPutPos, KamokuTaikeiNaibuID) VALUES ('0001', 1, 1, 5, 2, 0, '0', 'P', '0', '0', '0', '0', '0', '0', 1, '0', 0, 0, 0, 1)")
+                                  Db.Exec("INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID) VALUES ('0001', 1, 1, 5, 2, '1', '1', @p0, @p0, '9962', 1)", GokeiNaibuID)
+                                  reports = Printed.Reports("ZaiPjSonnekiOutputEditControl", Sub()
+                                                                                                job.Run("mnuPjKeisan", Sub(screen) BMenuJob.Press(screen, 10), behindCheck:=True)
+                                                                                                job.Run("mnuPjSonnekiOutput", Sub(screen) PrintApril(screen), behindCheck:=True)
+                                                                                            End Sub)
+                              End Sub)
+        Finally
+            Db.Exec("DELETE FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 1 AND HyoKbn = 5 AND GyoRenban = 2")
+            Db.Exec("DELETE FROM M_ZaiChohyoOrder WHERE JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 1 AND HyoKbn = 5 AND Renban = 2")
+        End Try
+        Assert.Empty(job.Errors)
+        Dim text As String = Assert.Single(reports)
+        Assert.Matches(" KamokuName: 材料仕入高", text)
+        Assert.Matches(" KamokuName: 材料費", text)
+    End Sub
+
     ''' <summary>The indirect-cost allocation sheet (frmZaiPjHaifugakuOutput), April printed: the April purchase of the
     ''' indirect-cost department B63, allocated wholly to the project B62 (the test's rate), on the seed's line of 811
     ''' under the department's own column and the project's.</summary>
