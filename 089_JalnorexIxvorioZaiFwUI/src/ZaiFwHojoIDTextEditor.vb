@@ -893,10 +893,10 @@ Public Class ZaiFwHojoIDTextEditor
     'ブランク追加
     Private Function BlankAdd(ByVal Value As String) As String
         If Value.Length <> 0 Then
-            ' The loop bound is inclusive, so a non-empty value gets MaxLength minus its length
-            ' plus one spaces. With MaxLength 3, "AB" gets two spaces and "ABC" gets one. Empty
-            ' text is returned untouched, so "no input" never turns into the all-blank code.
-            For i As Integer = Value.Length To txtHojoCode.MaxLength
+            ' A non-empty value is padded with spaces up to MaxLength. With MaxLength 3, "AB" gets
+            ' one space and "ABC" none. Empty text is returned untouched, so "no input" never
+            ' turns into the all-blank code.
+            For i As Integer = Value.Length To txtHojoCode.MaxLength - 1
                 Value += " "
             Next
         End If
