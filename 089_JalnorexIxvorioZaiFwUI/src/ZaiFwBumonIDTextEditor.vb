@@ -518,7 +518,7 @@ Processing:
         ' When DeleteGuide returns a DataSet, the first row's Code becomes the input. The row must
         ' exist. Modified is set because this change does not come from typing.
         Dim DS As DataSet = m_BumonGuide.DeleteGuide
-        If Not DS Is Nothing Then
+        If Not DS Is Nothing AndAlso Not Me.ReadOnly AndAlso Me.Enabled Then
             Me.txtBumonCode.Text = Framework.Library.NullReplace.NStr(DS.Tables(0).Rows(0)("Code"))
             Me.txtBumonCode.Modified = True
         End If
