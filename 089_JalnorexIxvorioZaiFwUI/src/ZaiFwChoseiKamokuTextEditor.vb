@@ -51,7 +51,7 @@ Public Class ZaiFwChoseiKamokuTextEditor
         ' When DeleteGuide returns a selection that was left open in the guide, that code is
         ' written into the box before focus moves on.
         selectDs = Me.m_ChoseiKamokuGuide.DeleteGuide()
-        If selectDs IsNot Nothing Then
+        If selectDs IsNot Nothing AndAlso Not Me.ReadOnly AndAlso Me.Enabled Then
             ' Only the first row is read, so a returned DataSet must hold at least one row in its
             ' first table.
             Me.txtChoseiKamoku.Text = NullReplace.NStr(selectDs.Tables(0).Rows(0).Item("Code"))
