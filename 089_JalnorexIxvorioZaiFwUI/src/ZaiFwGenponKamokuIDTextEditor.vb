@@ -645,7 +645,7 @@ Public Class ZaiFwGenponKamokuIDTextEditor
         Dim result As DataSet = Me.m_KamokuGuide.DeleteGuide()
 
         ' When closing the guide returns a row, its Code replaces whatever was typed.
-        If result IsNot Nothing Then
+        If result IsNot Nothing AndAlso Not Me.ReadOnly AndAlso Me.Enabled Then
             ' データベースバウンド値を設定
             Me.txtKamokuCode.Text = NullReplace.NStr(result.Tables(0).Rows(0)("Code"))
             ' The text was set by code, not by typing, so Modified is raised explicitly so the
