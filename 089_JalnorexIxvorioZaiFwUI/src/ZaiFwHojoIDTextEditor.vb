@@ -601,7 +601,7 @@ Public Class ZaiFwHojoIDTextEditor
 
         ' DeleteGuide returns a data set only when a row is picked in the guide. That row's Code
         ' then replaces the typed text.
-        If Not ds Is Nothing Then
+        If Not ds Is Nothing AndAlso Not Me.ReadOnly AndAlso Me.Enabled Then
             txtHojoCode.Text = Framework.Library.NullReplace.NStr(ds.Tables(0).Rows(0).Item("Code"))
             ' Modified is set so callers see a code taken from the guide as a change.
             txtHojoCode.Modified = True
