@@ -710,7 +710,7 @@ Partial Public Class ZaiFwKamokuIDTextEditor
         ' row's Code then replaces whatever was typed, so Rows(0) must exist whenever a
         ' dataset is returned.
         Dim retDataset As System.Data.DataSet = Me.m_KamokuGuide.DeleteGuide()
-        If Not retDataset Is Nothing Then
+        If Not retDataset Is Nothing AndAlso Not Me.ReadOnly AndAlso Me.Enabled Then
             txtKamokuCode.Text = NullReplace.NStr(retDataset.Tables(0).Rows(0).Item("Code"))
             ' Modified is set by hand because this Text comes from the guide and not from the
             ' keyboard.
