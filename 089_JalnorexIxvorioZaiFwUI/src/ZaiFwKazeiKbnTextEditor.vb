@@ -442,7 +442,7 @@ Partial Public Class ZaiFwKazeiKbnTextEditor : Implements IJalnorexErrorControl
         ' is pending. A returned DataSet must hold at least one table with one row, because only
         ' Tables(0).Rows(0) is read.
         Dim ds As DataSet = Me.m_KazeiKbnGuide.DeleteGuide()
-        If Not ds Is Nothing Then
+        If Not ds Is Nothing AndAlso Not Me.ReadOnly AndAlso Me.Enabled Then
             Me.txtKazeiKbn.Text = NStr(ds.Tables(0).Rows(0)("Code"))
             ' Setting Text from code does not count as a user edit, so Modified is raised by hand.
             ' This lets the host treat a guide pick the same as typing.
