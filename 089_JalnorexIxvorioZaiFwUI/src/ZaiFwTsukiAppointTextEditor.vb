@@ -522,7 +522,7 @@ Public Class ZaiFwTsukiAppointTextEditor
         ' into the text first and then checked like typed input.
         ReturnData = m_ShiwakeGuide.DeleteGuide()
 
-        If ReturnData IsNot Nothing Then
+        If ReturnData IsNot Nothing AndAlso Not Me.ReadOnly AndAlso Me.Enabled Then
             ' Only the first row of the first table is read. NStr is applied here but not in
             ' GuideClose, which assigns the Code item directly.
             Me.txtTsukiAppoint.Text = Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(ReturnData.Tables(0).Rows(0).Item("Code"))
