@@ -269,8 +269,8 @@ Public Class ZaiFwImplantGuideCodeTekiyo
             Dim TargetAllocationRow As MPosition = Me.shtKoteiTekiyo.TopLeft
             ' Clamps so the last page ends on the last row. With MaxMRows 30, a 10-row page and
             ' top row 15, 25 > 20, so the top becomes 20 and rows 20 to 29 show.
-            If TargetAllocationRow.MRow + Cnt > Me.shtKoteiTekiyo.MaxMRows - Cnt Then
-                Me.shtKoteiTekiyo.TopLeft = New MPosition(shtKoteiTekiyo.MaxMRows - Cnt, Me.shtKoteiTekiyo.TopLeft.Column, 0)
+            If TargetAllocationRow.MRow + Cnt > Me.shtKoteiTekiyo.MaxMRows - GridViewCount() Then
+                Me.shtKoteiTekiyo.TopLeft = New MPosition(shtKoteiTekiyo.MaxMRows - GridViewCount(), Me.shtKoteiTekiyo.TopLeft.Column, 0)
             Else
                 Me.shtKoteiTekiyo.TopLeft = New MPosition(shtKoteiTekiyo.TopLeft.MRow + Cnt, Me.shtKoteiTekiyo.TopLeft.Column, 0)
             End If
