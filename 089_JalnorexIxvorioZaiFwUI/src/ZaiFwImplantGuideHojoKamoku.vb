@@ -357,11 +357,11 @@ Public Class ZaiFwImplantGuideHojoKamoku
         End If
         If IsForward Then
 
-            ' Forward scrolling stops where the last step-sized block fits. For example, with
+            ' Forward scrolling stops where the last page fits. For example, with
             ' 40 rows, a 12-row page and the top at 25, 37 > 28, so the top becomes 28.
             ' Backward scrolling stops at 0. Only the code sheet scrolls.
-            If shtHojoCode.TopLeft.MRow + localGridLine > shtHojoCode.MaxMRows - localGridLine Then
-                shtHojoCode.TopLeft = New MPosition(shtHojoCode.MaxMRows - localGridLine, shtHojoCode.TopLeft.Column, 0)
+            If shtHojoCode.TopLeft.MRow + localGridLine > shtHojoCode.MaxMRows - GridViewCount() Then
+                shtHojoCode.TopLeft = New MPosition(shtHojoCode.MaxMRows - GridViewCount(), shtHojoCode.TopLeft.Column, 0)
             Else
                 shtHojoCode.TopLeft = New MPosition(shtHojoCode.TopLeft.MRow + localGridLine, shtHojoCode.TopLeft.Column, 0)
             End If
