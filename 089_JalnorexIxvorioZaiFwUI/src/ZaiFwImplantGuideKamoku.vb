@@ -313,10 +313,10 @@ Public Class ZaiFwImplantGuideKamoku
         shtKamoku.Redraw = False
         If IsForward Then   '次頁へのスクロール
             tlPos = shtKamoku.TopLeft
-            ' Forward paging stops so that TopLeft never passes MaxMRows − step_. With 40 rows, a
+            ' Forward paging stops so that TopLeft never passes MaxMRows minus one page. With 40 rows, a
             ' step of 10 and the top at 25, 35 exceeds 30 and the top goes to 30.
-            If tlPos.MRow + step_ > shtKamoku.MaxMRows - step_ Then
-                shtKamoku.TopLeft = New GrapeCity.Win.ElTabelle.MPosition(shtKamoku.MaxMRows - step_, shtKamoku.TopLeft.Column, 0)
+            If tlPos.MRow + step_ > shtKamoku.MaxMRows - GridViewCount() Then
+                shtKamoku.TopLeft = New GrapeCity.Win.ElTabelle.MPosition(shtKamoku.MaxMRows - GridViewCount(), shtKamoku.TopLeft.Column, 0)
             Else
                 shtKamoku.TopLeft = New GrapeCity.Win.ElTabelle.MPosition(shtKamoku.TopLeft.MRow + step_, shtKamoku.TopLeft.Column, 0)
             End If
