@@ -431,8 +431,8 @@ Partial Public Class ZaiFwImplantGuideKeyTekiyo
             If (IsForward) Then
                 ' Forward paging stops so that a full page remains. With 30 rows, a page of 10 and
                 ' the top at 15, the top moves to 20, not 25.
-                If (.TopLeft.MRow + fCnt) > (.MaxMRows - fCnt) Then
-                    .TopLeft = New MPosition(.MaxMRows - fCnt, .TopLeft.Column, 0)
+                If (.TopLeft.MRow + fCnt) > (.MaxMRows - GridViewCount()) Then
+                    .TopLeft = New MPosition(.MaxMRows - GridViewCount(), .TopLeft.Column, 0)
                 Else
                     .TopLeft = New MPosition(.TopLeft.MRow + fCnt, .TopLeft.Column, 0)
                 End If
