@@ -496,9 +496,9 @@ Public Class ZaiFwImplantGuideRensoTekiyo
         'スクロールした時の処理
         If IsForward Then
             'スクロールボタン前進
-            If (Me.shtRensoTekiyo.TopLeft.MRow + scrollLine) > (Me.shtRensoTekiyo.MaxMRows - scrollLine) Then
+            If (Me.shtRensoTekiyo.TopLeft.MRow + scrollLine) > (Me.shtRensoTekiyo.MaxMRows - Me.GridViewCount()) Then
                 '全体の行数-１行目にするとスクロールバー操作で表示していない表示していなくてもフォーカスをあげると入力していたデータを表示してしまう不具合が発生
-                Me.shtRensoTekiyo.TopLeft = New GrapeCity.Win.ElTabelle.MPosition((Me.shtRensoTekiyo.MaxMRows - scrollLine), Me.shtRensoTekiyo.TopLeft.Column)
+                Me.shtRensoTekiyo.TopLeft = New GrapeCity.Win.ElTabelle.MPosition((Me.shtRensoTekiyo.MaxMRows - Me.GridViewCount()), Me.shtRensoTekiyo.TopLeft.Column)
             Else
                 Me.shtRensoTekiyo.TopLeft = New GrapeCity.Win.ElTabelle.MPosition((Me.shtRensoTekiyo.TopLeft.MRow + scrollLine), Me.shtRensoTekiyo.TopLeft.Column)
             End If
