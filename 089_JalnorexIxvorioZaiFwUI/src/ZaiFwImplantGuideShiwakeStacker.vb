@@ -585,15 +585,15 @@ Public Class ZaiFwImplantGuideShiwakeStacker
 
             If (IsForward = True) Then
                 'スクロール可能なら
-                If shtShiwakeStacker.TopLeft.MRow + GridViewRowCount > shtShiwakeStacker.MaxMRows - GridViewRowCount Then
+                If shtShiwakeStacker.TopLeft.MRow + GridViewRowCount > shtShiwakeStacker.MaxMRows - Me.GridViewCount() Then
                     'データスクロールできない
 
-                    If shtShiwakeStacker.MaxMRows - GridViewRowCount > 0 Then
+                    If shtShiwakeStacker.MaxMRows - Me.GridViewCount() > 0 Then
                         '最大行以下ならば
 
                         '表示の一番上の位置をデータ数の設定(表示数ぶん引いた残り)にする
                         'この条件に当てはまる場合は無いはず。
-                        shtShiwakeStacker.TopLeft = New MPosition(shtShiwakeStacker.MaxMRows - GridViewRowCount, shtShiwakeStacker.TopLeft.Column, 0)
+                        shtShiwakeStacker.TopLeft = New MPosition(shtShiwakeStacker.MaxMRows - Me.GridViewCount(), shtShiwakeStacker.TopLeft.Column, 0)
 
                     End If
 
