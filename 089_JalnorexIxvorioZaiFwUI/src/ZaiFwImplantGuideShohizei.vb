@@ -362,8 +362,8 @@ Public Class ZaiFwImplantGuideShohizei
         If IsForward Then
             ' Forward paging stops so that a full page stays in view. With 30 rows and a page of
             ' 10, a top row of 15 would become 25, so it is clamped to 20.
-            If shtShohizei.TopLeft.MRow + cntScroll > shtShohizei.MaxMRows - cntScroll Then
-                shtShohizei.TopLeft = New GrapeCity.Win.ElTabelle.MPosition(shtShohizei.MaxMRows - cntScroll, shtShohizei.TopLeft.Column, 0)
+            If shtShohizei.TopLeft.MRow + cntScroll > shtShohizei.MaxMRows - GridViewCount() Then
+                shtShohizei.TopLeft = New GrapeCity.Win.ElTabelle.MPosition(shtShohizei.MaxMRows - GridViewCount(), shtShohizei.TopLeft.Column, 0)
             Else
                 shtShohizei.TopLeft = New GrapeCity.Win.ElTabelle.MPosition(shtShohizei.TopLeft.MRow + cntScroll, shtShohizei.TopLeft.Column, 0)
             End If
