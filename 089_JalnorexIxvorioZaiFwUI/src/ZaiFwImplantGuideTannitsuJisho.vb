@@ -684,7 +684,7 @@ Public Class ZaiFwImplantGuideTannitsuJisho
     End Function
 
     ''' <summary>
-    ''' Moving forward, the top row is clamped to MaxMRows - viewCnt. For example, with 30 rows, 11
+    ''' Moving forward, the top row is clamped to MaxMRows minus one page. For example, with 30 rows, 11
     ''' per page and top row 15, the new top is 19 rather than 26. Moving back clamps at 0. When
     ''' isRow is set, the view moves by one row.
     ''' </summary>
@@ -702,8 +702,8 @@ Public Class ZaiFwImplantGuideTannitsuJisho
         shtShiwakeJisho.Redraw = False
         If IsForward Then
             newPos = shtShiwakeJisho.TopLeft
-            If newPos.MRow + viewCnt > shtShiwakeJisho.MaxMRows - viewCnt Then
-                shtShiwakeJisho.TopLeft = New GrapeCity.Win.ElTabelle.MPosition(shtShiwakeJisho.MaxMRows - viewCnt, shtShiwakeJisho.TopLeft.Column, 0)
+            If newPos.MRow + viewCnt > shtShiwakeJisho.MaxMRows - GridViewCount() Then
+                shtShiwakeJisho.TopLeft = New GrapeCity.Win.ElTabelle.MPosition(shtShiwakeJisho.MaxMRows - GridViewCount(), shtShiwakeJisho.TopLeft.Column, 0)
             Else
                 shtShiwakeJisho.TopLeft = New GrapeCity.Win.ElTabelle.MPosition(shtShiwakeJisho.TopLeft.MRow + viewCnt, shtShiwakeJisho.TopLeft.Column, 0)
             End If
