@@ -438,11 +438,11 @@ Inherits ZaiFwImplantGuideBase
         shtTorihikisakiIchiran.Redraw = False
         '次ページの場合
         If IsForward Then
-            ' The top row is clamped so that a forward page never starts after MaxMRows -
-            ' FlipCount. For example, with 30 rows, a page of 10 and the top at 15, the top moves
+            ' The top row is clamped so that a forward step never starts after MaxMRows minus
+            ' one page. For example, with 30 rows, a page of 10 and the top at 15, the top moves
             ' to 20, not 25.
-            If shtTorihikisakiIchiran.TopLeft.MRow + FlipCount > shtTorihikisakiIchiran.MaxMRows - FlipCount Then
-                shtTorihikisakiIchiran.TopLeft = New GC.MPosition(shtTorihikisakiIchiran.MaxMRows - FlipCount, shtTorihikisakiIchiran.TopLeft.Column, 0)
+            If shtTorihikisakiIchiran.TopLeft.MRow + FlipCount > shtTorihikisakiIchiran.MaxMRows - GridViewCount() Then
+                shtTorihikisakiIchiran.TopLeft = New GC.MPosition(shtTorihikisakiIchiran.MaxMRows - GridViewCount(), shtTorihikisakiIchiran.TopLeft.Column, 0)
             Else
                 shtTorihikisakiIchiran.TopLeft = New GC.MPosition(shtTorihikisakiIchiran.TopLeft.MRow + FlipCount, shtTorihikisakiIchiran.TopLeft.Column, 0)
             End If
