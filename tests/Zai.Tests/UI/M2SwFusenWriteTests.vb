@@ -77,6 +77,26 @@ Public Class M2SwFusenWriteTests
         Assert.Null(removed)
     End Sub
 
+    ''' <summary>
+    ''' April chosen, a moment later one click on the 付箋 button opens the note (closed again unchanged).
+    ''' </summary>
+    <Fact>
+    Public Sub AClickOnTheNoteButtonOpensTheNote()
+        Dim shown As Boolean = False
+        Dim job As New BMenuJob(Function(f)
+                                    If TypeOf f Is Jalnorex.Ixvorio.Zai.Fw.UI.frmZaiFwClipNote Then shown = True
+                                    Return False
+                                End Function)
+        job.Run("mnuSwShiwakeInput", Sub(screen)
+                                         J02SwJobTests.ChooseApril(screen)
+                                         Threading.Thread.Sleep(600)
+                                         DirectCast(screen.Controls.Find("uclFusen", True).Single(), Button).PerformClick()
+                                         Application.DoEvents()
+                                     End Sub)
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.True(shown, "the note did not open")
+    End Sub
+
     ''' <summary>The journal's note of voucher No. 86 (colour and text), Nothing when it has none.</summary>
     Private Shared Function Note() As String
         Using con As SqlConnection = Connection.Create("Pap05DB")
