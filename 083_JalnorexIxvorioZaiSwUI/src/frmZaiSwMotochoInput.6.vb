@@ -426,11 +426,11 @@ Partial Public Class frmZaiSwMotochoInput
                     If Not rowItem Is Nothing Then
                         Select Case rowItem.ControlKbn
                             Case "1"
-                                backColor = Color.FromArgb(&HFFFF00)
+                                backColor = Color.FromArgb(&HFFFFFF00)
                             Case "2"
-                                backColor = Color.FromArgb(&HFF8C00)
+                                backColor = Color.FromArgb(&HFFFF8C00)
                             Case "3"
-                                backColor = Color.FromArgb(&H9ACD32)
+                                backColor = Color.FromArgb(&HFF9ACD32)
                         End Select
                     End If
                     Me.dgdMotochoList.Controller.SetCellBackColor(New GrapeCity.Win.ElTabelle.MPosition(rowIndex, 9, 1), backColor)
