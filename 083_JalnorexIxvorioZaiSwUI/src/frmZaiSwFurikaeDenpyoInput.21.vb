@@ -438,11 +438,11 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
 
                         If seikyuKbn IsNot Nothing Then
                             If seikyuKbn.ControlKbn = "1" Then
-                                cellBackColor = Color.FromArgb(&HFFFF00)
+                                cellBackColor = Color.FromArgb(&HFFFFFF00)
                             ElseIf seikyuKbn.ControlKbn = "2" Then
-                                cellBackColor = Color.FromArgb(&HFF8C00)
+                                cellBackColor = Color.FromArgb(&HFFFF8C00)
                             ElseIf seikyuKbn.ControlKbn = "3" Then
-                                cellBackColor = Color.FromArgb(&H9ACD32)
+                                cellBackColor = Color.FromArgb(&HFF9ACD32)
                             End If
                         End If
 
@@ -453,11 +453,11 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
 
                         If seikyuKbn IsNot Nothing Then
                             If seikyuKbn.ControlKbn = "1" Then
-                                cellBackColor = Color.FromArgb(&HFFFF00)
+                                cellBackColor = Color.FromArgb(&HFFFFFF00)
                             ElseIf seikyuKbn.ControlKbn = "2" Then
-                                cellBackColor = Color.FromArgb(&HFF8C00)
+                                cellBackColor = Color.FromArgb(&HFFFF8C00)
                             ElseIf seikyuKbn.ControlKbn = "3" Then
-                                cellBackColor = Color.FromArgb(&H9ACD32)
+                                cellBackColor = Color.FromArgb(&HFF9ACD32)
                             End If
                         End If
 
