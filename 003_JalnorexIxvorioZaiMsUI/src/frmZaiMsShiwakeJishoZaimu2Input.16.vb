@@ -207,11 +207,11 @@ Partial Public Class frmZaiMsShiwakeJishoZaimu2Input
                             If kariSeikyuKbnData IsNot Nothing Then
                                 'seikyuKbnData.ControlKbn:1 黄  2 オレンジ  3 緑
                                 If kariSeikyuKbnData.ControlKbn = "1" Then
-                                    kariSeikyuBackColor = Color.FromArgb(&HFFFF00)
+                                    kariSeikyuBackColor = Color.FromArgb(&HFFFFFF00)
                                 ElseIf kariSeikyuKbnData.ControlKbn = "2" Then
-                                    kariSeikyuBackColor = Color.FromArgb(&HFF8C00)
+                                    kariSeikyuBackColor = Color.FromArgb(&HFFFF8C00)
                                 ElseIf kariSeikyuKbnData.ControlKbn = "3" Then
-                                    kariSeikyuBackColor = Color.FromArgb(&H9ACD32)
+                                    kariSeikyuBackColor = Color.FromArgb(&HFF9ACD32)
                                 End If
                             End If
                             dgdShiwakeJishoMeisai(rowIndex, "Key21").BackColor = kariSeikyuBackColor
@@ -222,11 +222,11 @@ Partial Public Class frmZaiMsShiwakeJishoZaimu2Input
                             If kashiSeikyuKbnData IsNot Nothing Then
                                 'seikyuKbnData.ControlKbn:1 黄  2 オレンジ  3 緑
                                 If kashiSeikyuKbnData.ControlKbn = "1" Then
-                                    kashiSeikyuBackColor = Color.FromArgb(&HFFFF00)
+                                    kashiSeikyuBackColor = Color.FromArgb(&HFFFFFF00)
                                 ElseIf kashiSeikyuKbnData.ControlKbn = "2" Then
-                                    kashiSeikyuBackColor = Color.FromArgb(&HFF8C00)
+                                    kashiSeikyuBackColor = Color.FromArgb(&HFFFF8C00)
                                 ElseIf kashiSeikyuKbnData.ControlKbn = "3" Then
-                                    kashiSeikyuBackColor = Color.FromArgb(&H9ACD32)
+                                    kashiSeikyuBackColor = Color.FromArgb(&HFF9ACD32)
                                 End If
                             End If
                             dgdShiwakeJishoMeisai(rowIndex, "Key22").BackColor = kashiSeikyuBackColor
