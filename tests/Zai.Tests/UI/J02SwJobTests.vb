@@ -696,6 +696,43 @@ Public Class J02SwJobTests
     End Sub
 
     ''' <summary>
+    ''' 02-37: closing the screen with an account code typed on the grid's last row that no account has (987) is refused with
+    ''' its message and the screen stays open; it keeps its hold on the client (its T_FwkExclusion row) until it is closed.
+    ''' </summary>
+    <Fact>
+    Public Sub ARefusedCloseKeepsTheScreensLock()
+        Dim locksOpen As Integer = -1, locksAfterRefusal As Integer = -1
+        Dim stayedOpen As Boolean
+        Dim countLocks = Function()
+                             Using con As SqlConnection = Connection.Create("Pap05DB")
+                                 con.Open()
+                                 Return CInt(New SqlCommand("SELECT COUNT(*) FROM T_FwkExclusion WHERE JimushoID = '0001' AND NaibuID = 1", con).ExecuteScalar())
+                             End Using
+                         End Function
+        Dim job As New BMenuJob(Function(f) False)
+        job.Run("mnuSwNikkeiHyo", Sub(screen)
+                                      Dim sheet = DirectCast(screen.Controls.Find("dgdNikkeiHyo", True).Single(), JalnorexMultiRowSheetEx)
+                                      Dim last As Integer = sheet.MaxMRows - 1
+                                      Dim code As String = sheet(last, 0, 0).Text
+                                      sheet.Focus()
+                                      sheet.ActivePosition = New GrapeCity.Win.ElTabelle.MPosition(last, 0, 0)
+                                      sheet(last, 0, 0).Text = "987"
+                                      Application.DoEvents()
+                                      locksOpen = countLocks()
+                                      screen.Close()
+                                      Application.DoEvents()
+                                      stayedOpen = Not screen.IsDisposed
+                                      locksAfterRefusal = countLocks()
+                                      ' The row's own code typed back, as the user does, so the job's end closes the screen.
+                                      sheet(last, 0, 0).Text = code
+                                  End Sub)
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.True(stayedOpen, "the close was not refused; messages: " & String.Join(" | ", job.Messages))
+        Assert.True(locksOpen > 0)
+        Assert.Equal(locksOpen, locksAfterRefusal)
+    End Sub
+
+    ''' <summary>
     ''' 02-39: the list shows each user with vouchers entered apart (two users of the test's own, February 2027); with the
     ''' first user's row chosen, F10 (and Yes) posts only that user's voucher to the journal.
     ''' </summary>
