@@ -816,6 +816,45 @@ Public Class J02SwJobTests
     End Sub
 
     ''' <summary>
+    ''' 02-34: on April's voucher (credit tax category 10), a credit tax category typed that the client has none of (77) is
+    ''' refused by 訂正 (F7) with its message, and the voucher keeps 10; a category it has (34) is taken.
+    ''' </summary>
+    <Fact>
+    Public Sub VerifyCorrectionTakesOnlyARegisteredTaxCategory()
+        Dim afterUnknown As String = Nothing, afterKnown As String = Nothing, messagesAfterUnknown As Integer = -1
+        Dim job As New BMenuJob(Function(f) False)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                J02GtOutputJobTests.Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
+                                              "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
+                                              "VALUES ('0001', 1, 99024, 0, '0', 904, @p0, 1, 0, 110000, 110000, 0, 0, '0', '0', 0, '2', 5, 0, 110000, 110000, 11000, 0, '1', '5', 10, '1', 110000, N'verify', 0, 1)", New Date(2026, 4, 10))
+                job.Run("mnuSwVerify", Sub(screen)
+                                           Dim month = screen.Controls.Find("uclVerifyTsuki", True).Single().Controls.Find("txtTsukiAppoint", True).Single()
+                                           TypeInto(month, "4")
+                                           GetType(Control).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(month, New Object() {Keys.Enter})
+                                           Application.DoEvents()
+                                           Dim typed = screen.Controls.Find("txtKashiKazeiKbn", True).Single().Controls.Find("txtKazeiKbn", True).Single()
+                                           Dim confirmed = screen.Controls.Find("txtPreKashiKazeiKbn", True).Single().Controls.Find("txtKazeiKbn", True).Single()
+                                           TypeInto(typed, "77")
+                                           BMenuJob.Press(screen, 7)
+                                           afterUnknown = confirmed.Text
+                                           messagesAfterUnknown = job.Messages.Count
+                                           TypeInto(typed, "34")
+                                           BMenuJob.Press(screen, 7)
+                                           afterKnown = confirmed.Text
+                                       End Sub)
+            Finally
+                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99024")
+            End Try
+        End Using
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.Equal("10", afterUnknown)
+        Assert.True(messagesAfterUnknown > 0)
+        Assert.Equal("34", afterKnown)
+    End Sub
+
+    ''' <summary>
     ''' 02-34: April's sale (110,000, the test's own) to verify; 100,000 typed into 金額 and the Down arrow pressed (the
     ''' verify key): the box is marked as differing from the stored amount, and the cursor stays in it.
     ''' </summary>
