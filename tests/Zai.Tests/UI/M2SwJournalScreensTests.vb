@@ -269,6 +269,47 @@ Public Class M2SwJournalScreensTests
         Assert.NotEqual(keigen, colours(0))
     End Sub
 
+    ''' <summary>
+    ''' 表示 > 元帳 of 511 in May with two sales (No. 97 and 98), narrowed by its 伝票番号 filter to No. 97: F5 削除 of that
+    ''' voucher (its question answered Yes), the last one the filter shows, clears the filter, says so and shows the other.
+    ''' </summary>
+    <Fact>
+    Public Sub TheLedgerClearsItsFilterWhenTheLastVoucherItShowsIsDeleted()
+        Dim info As String = Nothing, shown As String() = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If f.GetType().Name <> "frmZaiFwShiwakeFilter" Then Return False
+                                    Dim list As CheckedListBox = DirectCast(f.Controls.Find("shtSelectData", True).Single(), CheckedListBox)
+                                    For i As Integer = 0 To list.Items.Count - 1
+                                        list.SetItemChecked(i, list.Items(i).ToString().Trim() = "97")
+                                    Next
+                                    CallByName(f.Controls.Find("btnFilter", True).Single(), "PerformClick", CallType.Method)
+                                    Return True
+                                End Function)
+        Try
+            For Each v In {({99510, 97, 1111}), ({99511, 98, 2222})}
+                Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, @p2, 1, @p3, 5, @p3, @p3)", v(0), v(1), New Date(2026, 5, 22), v(2))
+            Next
+            ClientSettings.Run(JournalStyle, Sub() job.Run("mnuSwShiwakeInput", Sub(journal)
+                Dim shiji As Form = Nothing
+                Dim ledger As Form = OpenMayLedger(journal, "511", shiji)
+                CallByName(Field(Of Object)(ledger, "uclFilter01"), "ShowList", CallType.Method)
+                Application.DoEvents()
+                BMenuJob.Press(ledger, 5)
+                info = Field(Of Control)(ledger, "lblInfo").Text
+                shown = LedgerRow(ledger)
+                ledger.Close()
+                Application.DoEvents()
+                shiji.Close()
+                Application.DoEvents()
+            End Sub))
+        Finally
+            Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (99510, 99511)")
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+        Assert.Equal("≪表示仕訳がないため絞込解除≫", info)
+        Assert.Equal("98", shown(0))
+    End Sub
+
     ''' <summary>表示 > 日記帳: 1 to 31 May confirmed open the day book listing the month's voucher.</summary>
     <Fact>
     Public Sub TheDayBookListsTheVouchersOfTheChosenMonth()
