@@ -25,7 +25,7 @@ Namespace UI
             Return user
         End Function
 
-        Private Shared Sub Voucher(ByVal serial As Integer, Optional ByVal history As Boolean = True)
+        Private Shared Sub Voucher(ByVal serial As Integer, Optional ByVal history As Boolean = True, Optional ByVal kingaku As Decimal = 3300)
             Dim ds As New ZaiShiwakeDenpyoData()
             Dim row = ds.M_ZaiShiwakeDenpyo.NewM_ZaiShiwakeDenpyoRow()
             row.JimushoID = "0001"
@@ -42,7 +42,7 @@ Namespace UI
             row.KashiZeiritsuKbn = "0"
             row.KariInputKbn = "0"
             row.KashiInputKbn = "0"
-            row.Kingaku = 3300
+            row.Kingaku = kingaku
             row.Tekiyo = "overlap"
             ds.M_ZaiShiwakeDenpyo.AddM_ZaiShiwakeDenpyoRow(row)
             Call New ZaiShiwakeDenpyoDac().InsertInfo(ds, UserID:="zai01")
@@ -126,6 +126,32 @@ Namespace UI
             Assert.Equal("削除=□,借方科目=741,金額=3,300,摘要=overlap", shown)
             Assert.Equal("削除=■,借方科目=741,金額=3,300,摘要=overlap", ticked)
             Assert.Equal({False, True}, deleted)
+        End Sub
+
+        ''' <summary>
+        ''' Two vouchers of no amount that repeat each other: the screen titles their group with its amount, 金額:0円, as it
+        ''' titles a group of any other amount.
+        ''' </summary>
+        <Fact>
+        Public Sub TheGroupOfRepeatingVouchersOfNoAmountIsTitledWithTheAmount()
+            Voucher(9817, kingaku:=0)
+            Voucher(9818, kingaku:=0)
+            Dim titles As String() = Nothing
+            Dim job As New BMenuJob(Function(f)
+                                        If f.GetType().Name <> "frmZaiSwShiwakeOverlapCheckShiji" Then Return False
+                                        DirectCast(f.Controls.Find("uclMonth", True).Single(), Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor).Value = 1
+                                        DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
+                                        Return True
+                                    End Function)
+            Try
+                job.Run("mnuSwShiwakeOverlapCheck", Sub(screen) titles = screen.Controls.Find("lblSerchPattern", True).Select(Function(l) l.Text).ToArray())
+            Finally
+                Call New ZaiShiwakeDenpyoDac().DeleteInfo("0001", 1, 9817)
+                Call New ZaiShiwakeDenpyoDac().DeleteInfo("0001", 1, 9818)
+                Db.Exec("DELETE FROM M_ZaiHistory WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (9817, 9818)")
+            End Try
+            Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+            Assert.Contains(titles, Function(t) t.Contains("金額:0円"))
         End Sub
 
     End Class
