@@ -521,7 +521,7 @@ Imports Jalnorex.Ixvorio.Zai.Fw2.Data
 				bumonGokeiZandakaZenkiDs.Clear()
 
 				' Returns the index of the group row whose names and code this line uses. For
-				' a total it is the group's first row. For accounts it is the non-zero account
+				' a total it is the total's own row. For accounts it is the non-zero account
 				' with the smallest KamokuCodeChar.
 				index = SelectBumonGokeiZandakaData(bumonGokeiZandakaTokiDs, bumonGokeiZandakaZenkiDs, tsukisu, bumonNaibuID, vChohyoOrderExRow.GyoKbn, i, renbanCount)
 
@@ -772,7 +772,7 @@ Imports Jalnorex.Ixvorio.Zai.Fw2.Data
 					tokiDs.C_ZaiBumonGokeiZandaka.ImportRow(teishutsuZandakaTokiData)
 					zenkiDs.C_ZaiBumonGokeiZandaka.ImportRow(zenkiTeishutsuZandakaDataRow)
 
-					Return currentIndex
+					Return i
 				End If
 			End If
 
