@@ -1287,10 +1287,10 @@ Public Class ZaiBmHaifugakuOutputCreateLogic
                         ElseIf chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).CodeOutputKbn.Equals("1") AndAlso hasFukusuGyou Then
                             meisaiNewRow.KamokuCode = chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(minExCount).KamokuCode.ToString
                         ElseIf Not hasFukusuGyou Then
-                            meisaiNewRow.KamokuCode = chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(minExCount).KamokuCode.ToString
+                            meisaiNewRow.KamokuCode = chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).KamokuCode.ToString
                         End If
                     Else
-                        meisaiNewRow.KamokuCode = chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(minExCount).KamokuCode.ToString
+                        meisaiNewRow.KamokuCode = chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).KamokuCode.ToString
                     End If
                 Else
                     If chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).GyoKbn.Equals("0") Then
