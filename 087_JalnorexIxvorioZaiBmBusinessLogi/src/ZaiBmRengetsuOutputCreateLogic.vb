@@ -3036,29 +3036,29 @@ Public Class ZaiBmRengetsuOutputCreateLogic
                                     '符号区分で判定する
                                     If chohyoOrderExlist(zaikodataIndex).SeifuKbn.Equals("M") Then
 
-                                        cZaiBumonRengetsuOutputMeisaiRow.Kingaku1 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku1 * -1
+                                        If Not cZaiBumonRengetsuOutputMeisaiRow.IsKingaku1Null Then cZaiBumonRengetsuOutputMeisaiRow.Kingaku1 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku1 * -1
 
-                                        cZaiBumonRengetsuOutputMeisaiRow.Kingaku2 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku2 * -1
+                                        If Not cZaiBumonRengetsuOutputMeisaiRow.IsKingaku2Null Then cZaiBumonRengetsuOutputMeisaiRow.Kingaku2 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku2 * -1
 
-                                        cZaiBumonRengetsuOutputMeisaiRow.Kingaku3 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku3 * -1
+                                        If Not cZaiBumonRengetsuOutputMeisaiRow.IsKingaku3Null Then cZaiBumonRengetsuOutputMeisaiRow.Kingaku3 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku3 * -1
 
-                                        cZaiBumonRengetsuOutputMeisaiRow.Kingaku4 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku4 * -1
+                                        If Not cZaiBumonRengetsuOutputMeisaiRow.IsKingaku4Null Then cZaiBumonRengetsuOutputMeisaiRow.Kingaku4 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku4 * -1
 
-                                        cZaiBumonRengetsuOutputMeisaiRow.Kingaku5 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku5 * -1
+                                        If Not cZaiBumonRengetsuOutputMeisaiRow.IsKingaku5Null Then cZaiBumonRengetsuOutputMeisaiRow.Kingaku5 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku5 * -1
 
-                                        cZaiBumonRengetsuOutputMeisaiRow.Kingaku6 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku6 * -1
+                                        If Not cZaiBumonRengetsuOutputMeisaiRow.IsKingaku6Null Then cZaiBumonRengetsuOutputMeisaiRow.Kingaku6 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku6 * -1
 
-                                        cZaiBumonRengetsuOutputMeisaiRow.Kingaku7 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku7 * -1
+                                        If Not cZaiBumonRengetsuOutputMeisaiRow.IsKingaku7Null Then cZaiBumonRengetsuOutputMeisaiRow.Kingaku7 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku7 * -1
 
-                                        cZaiBumonRengetsuOutputMeisaiRow.Kingaku8 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku8 * -1
+                                        If Not cZaiBumonRengetsuOutputMeisaiRow.IsKingaku8Null Then cZaiBumonRengetsuOutputMeisaiRow.Kingaku8 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku8 * -1
 
-                                        cZaiBumonRengetsuOutputMeisaiRow.Kingaku9 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku9 * -1
+                                        If Not cZaiBumonRengetsuOutputMeisaiRow.IsKingaku9Null Then cZaiBumonRengetsuOutputMeisaiRow.Kingaku9 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku9 * -1
 
-                                        cZaiBumonRengetsuOutputMeisaiRow.Kingaku10 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku10 * -1
+                                        If Not cZaiBumonRengetsuOutputMeisaiRow.IsKingaku10Null Then cZaiBumonRengetsuOutputMeisaiRow.Kingaku10 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku10 * -1
 
-                                        cZaiBumonRengetsuOutputMeisaiRow.Kingaku11 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku11 * -1
+                                        If Not cZaiBumonRengetsuOutputMeisaiRow.IsKingaku11Null Then cZaiBumonRengetsuOutputMeisaiRow.Kingaku11 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku11 * -1
 
-                                        cZaiBumonRengetsuOutputMeisaiRow.Kingaku12 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku12 * -1
+                                        If Not cZaiBumonRengetsuOutputMeisaiRow.IsKingaku12Null Then cZaiBumonRengetsuOutputMeisaiRow.Kingaku12 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku12 * -1
 
                                         cZaiBumonRengetsuOutputMeisaiRow.RuikeiKingaku = cZaiBumonRengetsuOutputMeisaiRow.RuikeiKingaku * -1
 
@@ -3374,29 +3374,29 @@ Public Class ZaiBmRengetsuOutputCreateLogic
                                 '符号区分で判定する
                                 If chohyoOrderExlist(zaikodataIndex).SeifuKbn.Equals("M") Then
 
-                                    cZaiBumonRengetsuOutputMeisaiRow.Kingaku1 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku1 * -1
+                                    If Not cZaiBumonRengetsuOutputMeisaiRow.IsKingaku1Null Then cZaiBumonRengetsuOutputMeisaiRow.Kingaku1 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku1 * -1
 
-                                    cZaiBumonRengetsuOutputMeisaiRow.Kingaku2 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku2 * -1
+                                    If Not cZaiBumonRengetsuOutputMeisaiRow.IsKingaku2Null Then cZaiBumonRengetsuOutputMeisaiRow.Kingaku2 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku2 * -1
 
-                                    cZaiBumonRengetsuOutputMeisaiRow.Kingaku3 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku3 * -1
+                                    If Not cZaiBumonRengetsuOutputMeisaiRow.IsKingaku3Null Then cZaiBumonRengetsuOutputMeisaiRow.Kingaku3 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku3 * -1
 
-                                    cZaiBumonRengetsuOutputMeisaiRow.Kingaku4 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku4 * -1
+                                    If Not cZaiBumonRengetsuOutputMeisaiRow.IsKingaku4Null Then cZaiBumonRengetsuOutputMeisaiRow.Kingaku4 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku4 * -1
 
-                                    cZaiBumonRengetsuOutputMeisaiRow.Kingaku5 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku5 * -1
+                                    If Not cZaiBumonRengetsuOutputMeisaiRow.IsKingaku5Null Then cZaiBumonRengetsuOutputMeisaiRow.Kingaku5 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku5 * -1
 
-                                    cZaiBumonRengetsuOutputMeisaiRow.Kingaku6 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku6 * -1
+                                    If Not cZaiBumonRengetsuOutputMeisaiRow.IsKingaku6Null Then cZaiBumonRengetsuOutputMeisaiRow.Kingaku6 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku6 * -1
 
-                                    cZaiBumonRengetsuOutputMeisaiRow.Kingaku7 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku7 * -1
+                                    If Not cZaiBumonRengetsuOutputMeisaiRow.IsKingaku7Null Then cZaiBumonRengetsuOutputMeisaiRow.Kingaku7 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku7 * -1
 
-                                    cZaiBumonRengetsuOutputMeisaiRow.Kingaku8 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku8 * -1
+                                    If Not cZaiBumonRengetsuOutputMeisaiRow.IsKingaku8Null Then cZaiBumonRengetsuOutputMeisaiRow.Kingaku8 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku8 * -1
 
-                                    cZaiBumonRengetsuOutputMeisaiRow.Kingaku9 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku9 * -1
+                                    If Not cZaiBumonRengetsuOutputMeisaiRow.IsKingaku9Null Then cZaiBumonRengetsuOutputMeisaiRow.Kingaku9 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku9 * -1
 
-                                    cZaiBumonRengetsuOutputMeisaiRow.Kingaku10 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku10 * -1
+                                    If Not cZaiBumonRengetsuOutputMeisaiRow.IsKingaku10Null Then cZaiBumonRengetsuOutputMeisaiRow.Kingaku10 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku10 * -1
 
-                                    cZaiBumonRengetsuOutputMeisaiRow.Kingaku11 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku11 * -1
+                                    If Not cZaiBumonRengetsuOutputMeisaiRow.IsKingaku11Null Then cZaiBumonRengetsuOutputMeisaiRow.Kingaku11 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku11 * -1
 
-                                    cZaiBumonRengetsuOutputMeisaiRow.Kingaku12 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku12 * -1
+                                    If Not cZaiBumonRengetsuOutputMeisaiRow.IsKingaku12Null Then cZaiBumonRengetsuOutputMeisaiRow.Kingaku12 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku12 * -1
 
                                     cZaiBumonRengetsuOutputMeisaiRow.RuikeiKingaku = cZaiBumonRengetsuOutputMeisaiRow.RuikeiKingaku * -1
 
