@@ -292,4 +292,38 @@ Public Class BBmRengetsuYosanKanriJobTests
         Next
     End Sub
 
+    ''' <summary>
+    ''' 05-52 部門別連続損益計算書 (mnuBmRengetsuOutput) for April, a department with an April voucher of 支払手数料 (6,060), its
+    ''' line's sign set to minus (SeifuKbn M, as a user sets a report line's sign): the line prints April's amount and the total
+    ''' with the sign and leaves the months after April blank, as the other lines do (before, the sign flip turned them into 0).
+    ''' </summary>
+    <Fact>
+    Public Sub MonthlyTableLeavesTheLaterMonthsOfAMinusLineBlank()
+        Dim job As New BMenuJob(Function(f) False)
+        Dim reports As String() = Nothing
+        ClientSettings.Run({New Object() {"M_ZaiBasicInfo", "BumonKanriShiyoKbn", True}},
+            Sub()
+                Try
+                    Db.Exec("UPDATE M_ZaiChohyoOrder SET SeifuKbn = 'M' WHERE JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 1 AND HyoKbn = 3 AND Renban = 741")
+                    Db.Exec("INSERT INTO M_CmmZaiKomonsakiBumonInfo (JimushoID, NaibuID, BumonNaibuID, BumonCode, BumonName, Furigana, KyotsuhiBumon, BumonLevel, JigyoKbn, HaifuGakuKbn, SortNumber) VALUES ('0001', 1, @p0, 'B60', N'B60部門', '', '0', '0', '0', '0', 1)", BumonNaibuID)
+                    Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariBumonNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, 7, @p2, 6060, 1, 6060, 6060)",
+                            SerialNumber, New Date(2026, 4, 20), BumonNaibuID)
+                    reports = Printed.Reports("ZaiBmRengetsuOutputEditControl", Sub() job.Run("mnuBmRengetsuOutput", Sub(screen)
+                                                        DirectCast(screen.Controls.Find("uclFromOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                                        DirectCast(screen.Controls.Find("uclToOutputMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                                        DirectCast(screen.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                                        BMenuJob.Press(screen, 9)
+                                                    End Sub))
+                Finally
+                    Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = @p0", SerialNumber)
+                    Db.Exec("DELETE FROM M_ZaiBumonKamokuZandaka WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID)
+                    Db.Exec("DELETE FROM M_CmmZaiKomonsakiBumonInfo WHERE JimushoID = '0001' AND NaibuID = 1 AND BumonNaibuID = @p0", BumonNaibuID)
+                    Db.Exec("UPDATE M_ZaiChohyoOrder SET SeifuKbn = 'P' WHERE JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 1 AND HyoKbn = 3 AND Renban = 741")
+                End Try
+            End Sub)
+        Assert.Empty(job.Errors)
+        Assert.True(reports.Length = 1, String.Join(" | ", job.Messages))
+        Assert.Matches("KamokuName: 支払手数料\n.*Kingaku1: △6,060\n.*Kingaku2: \n(?:.*\n){9}.*Kingaku12: \n.*RuikeiKingaku: △6,060\n", reports(0).Replace(vbCrLf, vbLf))
+    End Sub
+
 End Class
