@@ -484,18 +484,18 @@ Partial Public Class ZaiBmRengetsuOutputFormCreateLogic
             ' same way as the amount rows.
             WariaiMeisaiRow.YosanKingaku = WariaiMeisaiRow.YosanKingaku * -1D
             WariaiMeisaiRow.RuikeiKingaku = WariaiMeisaiRow.RuikeiKingaku * -1D
-            WariaiMeisaiRow.Kingaku1 = WariaiMeisaiRow.Kingaku1 * -1D
-            WariaiMeisaiRow.Kingaku2 = WariaiMeisaiRow.Kingaku2 * -1D
-            WariaiMeisaiRow.Kingaku3 = WariaiMeisaiRow.Kingaku3 * -1D
-            WariaiMeisaiRow.Kingaku4 = WariaiMeisaiRow.Kingaku4 * -1D
-            WariaiMeisaiRow.Kingaku5 = WariaiMeisaiRow.Kingaku5 * -1D
-            WariaiMeisaiRow.Kingaku6 = WariaiMeisaiRow.Kingaku6 * -1D
-            WariaiMeisaiRow.Kingaku7 = WariaiMeisaiRow.Kingaku7 * -1D
-            WariaiMeisaiRow.Kingaku8 = WariaiMeisaiRow.Kingaku8 * -1D
-            WariaiMeisaiRow.Kingaku9 = WariaiMeisaiRow.Kingaku9 * -1D
-            WariaiMeisaiRow.Kingaku10 = WariaiMeisaiRow.Kingaku10 * -1D
-            WariaiMeisaiRow.Kingaku11 = WariaiMeisaiRow.Kingaku11 * -1D
-            WariaiMeisaiRow.Kingaku12 = WariaiMeisaiRow.Kingaku12 * -1D
+            If Not WariaiMeisaiRow.IsKingaku1Null Then WariaiMeisaiRow.Kingaku1 = WariaiMeisaiRow.Kingaku1 * -1D
+            If Not WariaiMeisaiRow.IsKingaku2Null Then WariaiMeisaiRow.Kingaku2 = WariaiMeisaiRow.Kingaku2 * -1D
+            If Not WariaiMeisaiRow.IsKingaku3Null Then WariaiMeisaiRow.Kingaku3 = WariaiMeisaiRow.Kingaku3 * -1D
+            If Not WariaiMeisaiRow.IsKingaku4Null Then WariaiMeisaiRow.Kingaku4 = WariaiMeisaiRow.Kingaku4 * -1D
+            If Not WariaiMeisaiRow.IsKingaku5Null Then WariaiMeisaiRow.Kingaku5 = WariaiMeisaiRow.Kingaku5 * -1D
+            If Not WariaiMeisaiRow.IsKingaku6Null Then WariaiMeisaiRow.Kingaku6 = WariaiMeisaiRow.Kingaku6 * -1D
+            If Not WariaiMeisaiRow.IsKingaku7Null Then WariaiMeisaiRow.Kingaku7 = WariaiMeisaiRow.Kingaku7 * -1D
+            If Not WariaiMeisaiRow.IsKingaku8Null Then WariaiMeisaiRow.Kingaku8 = WariaiMeisaiRow.Kingaku8 * -1D
+            If Not WariaiMeisaiRow.IsKingaku9Null Then WariaiMeisaiRow.Kingaku9 = WariaiMeisaiRow.Kingaku9 * -1D
+            If Not WariaiMeisaiRow.IsKingaku10Null Then WariaiMeisaiRow.Kingaku10 = WariaiMeisaiRow.Kingaku10 * -1D
+            If Not WariaiMeisaiRow.IsKingaku11Null Then WariaiMeisaiRow.Kingaku11 = WariaiMeisaiRow.Kingaku11 * -1D
+            If Not WariaiMeisaiRow.IsKingaku12Null Then WariaiMeisaiRow.Kingaku12 = WariaiMeisaiRow.Kingaku12 * -1D
         End If
 
         'KK_meisai_seisin
