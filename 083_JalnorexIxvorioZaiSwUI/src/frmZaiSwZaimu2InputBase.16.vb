@@ -116,7 +116,7 @@ Partial Public Class frmZaiSwZaimu2InputBase
         ElseIf (ControlName = uclKariInputKbn.Name) OrElse (ControlName = uclKariZeiritsuKbn.Name) OrElse (ControlName = uclKariKazeiKbn.Name) OrElse (ControlName = uclKariSeikyuKbn.Name) OrElse (ControlName = uclKashiInputKbn.Name) OrElse _
             (ControlName = uclKashiZeiritsuKbn.Name) OrElse (ControlName = uclKashiKazeiKbn.Name) OrElse (ControlName = uclKashiSeikyuKbn.Name) Then
             Me.BasicInfoData.M_ZaiBasicInfo(0).ShohizeiGuideDispKbn = val
-        ElseIf (ControlName = txtKingaku.Name) OrElse (ControlName = uclTekiyo.Name) Then
+        ElseIf (ControlName = txtKingaku.Name) OrElse (ControlName = uclTekiyo.Name) OrElse (ControlName = txtShohizeigaku.Name) Then
             Me.BasicInfoData.M_ZaiBasicInfo(0).TekiyoGuideDispKbn = val
         End If
     End Sub
