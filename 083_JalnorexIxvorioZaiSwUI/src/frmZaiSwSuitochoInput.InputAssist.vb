@@ -82,7 +82,7 @@ Partial Public Class frmZaiSwSuitochoInput
                 info.BumonGuideDispKbn = val
             Case uclAitekataInputKbn.Name, uclAitekataZeiritsuKbn.Name, uclAitekataKazeiKbn.Name, uclAitekataSeikyuKbn.Name
                 info.ShohizeiGuideDispKbn = val
-            Case txtNyukingaku.Name, txtShukkingaku.Name, uclTekiyo.Name
+            Case txtNyukingaku.Name, txtShukkingaku.Name, uclTekiyo.Name, txtShohizeigaku.Name
                 info.TekiyoGuideDispKbn = val
         End Select
     End Sub
