@@ -625,15 +625,13 @@ Partial Public Class ZaiFwZoomPictuerBox
                 RemoveHandler ownerForm.KeyDown, AddressOf ZaiFwPictuerBoxEx_KeyDown
 
                 If ownerForm.GetType Is GetType(frmZaiFwVoucherImage) Then
-                    Using frm As frmZaiFwVoucherImage = CType(ownerForm, frmZaiFwVoucherImage)
+                    Dim frm As frmZaiFwVoucherImage = CType(ownerForm, frmZaiFwVoucherImage)
 
-                        If frm.MyOwner IsNot Nothing AndAlso isOwerFormEventHook Then
-                            isOwerFormEventHook = False
-                            RemoveHandler frm.MyOwner.KeyUp, AddressOf ZaiFwPictuerBoxEx_KeyUp
-                            RemoveHandler frm.MyOwner.KeyDown, AddressOf ZaiFwPictuerBoxEx_KeyDown
-                        End If
-
-                    End Using
+                    If frm.MyOwner IsNot Nothing AndAlso isOwerFormEventHook Then
+                        isOwerFormEventHook = False
+                        RemoveHandler frm.MyOwner.KeyUp, AddressOf ZaiFwPictuerBoxEx_KeyUp
+                        RemoveHandler frm.MyOwner.KeyDown, AddressOf ZaiFwPictuerBoxEx_KeyDown
+                    End If
                 End If
             End If
 
