@@ -219,6 +219,56 @@ Public Class BSpShiwakeListJobTests
         Assert.Equal({99438, 99439}, shown.ToArray())
     End Sub
 
+    ''' <summary>
+    ''' 13-33's F7 一括置換 over April's list, on a client that types its 10% as 1 and its 3% as 5 (税率区分 5 and 1 given
+    ''' those input numbers, as the rate setting stores them in M_ZaiZeiritsuCustomInfo), with 税率 10.00% chosen to be
+    ''' replaced by 軽8.00%, 置換確認, then 置換 on the preview and Yes: the April sale at 10% is stored at 軽8% (税率区分 4).
+    ''' </summary>
+    <Fact>
+    Public Sub F7ReplacesTheChosenRate()
+        Dim rate As Object = Nothing
+        Dim choose = Sub(f As Form, name As String, shown As String)
+                         Dim box As ComboBox = f.Controls.Find(name, True).Single().Controls.OfType(Of ComboBox)().Single()
+                         box.SelectedIndex = Enumerable.Range(0, box.Items.Count).First(Function(i) box.GetItemText(box.Items(i)).EndsWith(":" & shown))
+                     End Sub
+        Dim job As New BMenuJob(Function(f)
+                                    Select Case f.Name
+                                        Case "frmZaiSpTsukiShitei"
+                                            DirectCast(f.Controls.Find("uclFromDenpyoMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                            DirectCast(f.Controls.Find("uclToDenpyoMonth", True).Single(), ZaiFwTsukiAppointTextEditor).Value = 4
+                                            DirectCast(f.Controls.Find("btnOK", True).Single(), Button).PerformClick()
+                                        Case "frmZaiSpIkkatsuChikan"
+                                            choose(f, "uclFromZeiritsuKbn", "10.00%")
+                                            choose(f, "uclToZeiritsuKbn", "軽8.00%")
+                                            DirectCast(f.Controls.Find("btnChikan", True).Single(), Button).PerformClick()
+                                        Case "frmZaiSpIkkatsuChikanList"
+                                            DirectCast(f.Controls.Find("btnBaseAffirmation", True).Single(), Button).PerformClick()
+                                        Case Else
+                                            Return BMenuJob.Yes(f)
+                                    End Select
+                                    Return True
+                                End Function)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                Exec(con, "INSERT INTO M_ZaiZeiritsuCustomInfo (JimushoID, NaibuID, ZeiritsuTekiyoKikanFrom, ZeiritsuTekiyoKikanTo, ZeiritsuKbn, ZeiritsuInputNo, DisplayKbn) VALUES (@p0, @p1, @p2, @p3, '5', '1', 1), (@p0, @p1, @p2, @p3, '1', '5', 1)",
+                     "0001", 1, New Date(2019, 10, 1), New Date(9999, 12, 31))
+                Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, KashiZeiritsuKbn, Kingaku, Tekiyo) VALUES (@p0, @p1, @p2, 0, '0', @p3, 2, 5500, 5, 5500, '5', 5500, N'J33 uriage')",
+                     "0001", 1, 99434, New Date(2026, 4, 20))
+                job.Run("mnuSpShiwakeList", Sub(screen) BMenuJob.Press(screen, 7))
+                Using cmd As New SqlCommand("SELECT KashiZeiritsuKbn FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99434", con)
+                    rate = cmd.ExecuteScalar()
+                End Using
+            Finally
+                Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = @p0 AND NaibuID = @p1 AND SerialNumber = @p2", "0001", 1, 99434)
+                Exec(con, "DELETE FROM M_ZaiZeiritsuCustomInfo WHERE JimushoID = @p0 AND NaibuID = @p1", "0001", 1)
+            End Try
+        End Using
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Assert.DoesNotContain(job.Messages, Function(m) m.Contains("が発生しました"))
+        Assert.True("4" = CStr(rate), CStr(rate) & "; messages: " & String.Join(" | ", job.Messages))
+    End Sub
+
     Private Shared Sub Exec(ByVal con As SqlConnection, ByVal sql As String, ParamArray values() As Object)
         Using cmd As New SqlCommand(sql, con)
             For i As Integer = 0 To values.Length - 1
