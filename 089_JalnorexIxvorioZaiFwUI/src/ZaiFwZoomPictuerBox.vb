@@ -158,10 +158,14 @@ Partial Public Class ZaiFwZoomPictuerBox
             m_PenWidth = value
             ' New pens keep each colour with the new width, and the rebuild makes DrawData use
             ' them.
+            Dim oldPens() As Pen = {m_AmountPen, m_invoiceNumberPen, m_DatePen, m_OtherPen}
             m_AmountPen = New Pen(m_AmountPen.Color, m_PenWidth)
             m_invoiceNumberPen = New Pen(m_invoiceNumberPen.Color, m_PenWidth)
             m_DatePen = New Pen(m_DatePen.Color, m_PenWidth)
             m_OtherPen = New Pen(m_OtherPen.Color, m_PenWidth)
+            For Each oldPen As Pen In oldPens
+                oldPen.Dispose()
+            Next
             SetAnalysisPosition()
             Me.Invalidate()
         End Set
