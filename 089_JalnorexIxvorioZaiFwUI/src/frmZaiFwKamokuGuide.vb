@@ -847,6 +847,9 @@ Public Class frmZaiFwKamokuGuide
             End If
 
         Next
+        If Not Result Then
+            GuideView.RowFilter = OldFilter
+        End If
 
         If Not DgdGuide Is Nothing Then
             DgdGuide.Redraw = True
