@@ -267,8 +267,11 @@ Partial Public Class frmZaiFwMenu
             ' Set before Open so the form sees the consumption tax context, then restored to
             ' ZaiUserContext.
             Me.UserContext = ShzUserContext
-            FormController.Instance.Open("frmShzVR051YoshikiSelect", Me, holder)
-            Me.UserContext = ZaiUserContext
+            Try
+                FormController.Instance.Open("frmShzVR051YoshikiSelect", Me, holder)
+            Finally
+                Me.UserContext = ZaiUserContext
+            End Try
         Catch ex As Exception
             UIUtil.ShowErrorMessage("帳表様式選択ボタン押下時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -331,8 +334,11 @@ Partial Public Class frmZaiFwMenu
             holder.GeneralData.Add("0")
             ' Same switch and restore pattern as the other consumption tax screens.
             Me.UserContext = ShzUserContext
-            FormController.Instance.Open("frmShzTodokedeInput", Me, holder)
-            Me.UserContext = ZaiUserContext
+            Try
+                FormController.Instance.Open("frmShzTodokedeInput", Me, holder)
+            Finally
+                Me.UserContext = ZaiUserContext
+            End Try
         Catch ex As Exception
             '2020.06.29 消費税表示名称変更対応
             UIUtil.ShowErrorMessage("届出情報入力ボタン押下時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -440,8 +446,11 @@ Partial Public Class frmZaiFwMenu
             holder.GeneralData.Add("0")
             ' Same switch and restore pattern as the other consumption tax screens.
             Me.UserContext = ShzUserContext
-            FormController.Instance.Open("frmShzNofushoInput", Me, holder)
-            Me.UserContext = ZaiUserContext
+            Try
+                FormController.Instance.Open("frmShzNofushoInput", Me, holder)
+            Finally
+                Me.UserContext = ZaiUserContext
+            End Try
 
         Catch ex As Exception
             'コードの動作中にエラーが発生した場合のエラー処理
@@ -549,8 +558,11 @@ Partial Public Class frmZaiFwMenu
 
             ' Same switch and restore pattern, with no holder passed.
             Me.UserContext = KojUserContext
-            FormController.Instance.Open("frmKojKihonAip", Me, Nothing)
-            Me.UserContext = ZaiUserContext
+            Try
+                FormController.Instance.Open("frmKojKihonAip", Me, Nothing)
+            Finally
+                Me.UserContext = ZaiUserContext
+            End Try
         Catch ex As Exception
             UIUtil.ShowErrorMessage("個人決算基本情報登録・訂正ボタン押下時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -571,13 +583,19 @@ Partial Public Class frmZaiFwMenu
                 Case "0"
                     'フォームコントローラーを使用するように変更
                     Me.UserContext = KojUserContext
-                    FormController.Instance.Open("frmKojAip", Me, Nothing)
-                    Me.UserContext = ZaiUserContext
+                    Try
+                        FormController.Instance.Open("frmKojAip", Me, Nothing)
+                    Finally
+                        Me.UserContext = ZaiUserContext
+                    End Try
                 Case "2"
                     'フォームコントローラーを使用するように変更
                     Me.UserContext = KojUserContext
-                    FormController.Instance.Open("frmKojAig", Me, Nothing)
-                    Me.UserContext = ZaiUserContext
+                    Try
+                        FormController.Instance.Open("frmKojAig", Me, Nothing)
+                    Finally
+                        Me.UserContext = ZaiUserContext
+                    End Try
             End Select
         Catch ex As Exception
             UIUtil.ShowErrorMessage("青色申告決算書入力ボタン押下時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -595,8 +613,11 @@ Partial Public Class frmZaiFwMenu
 
             'フォームコントローラーを使用するように変更
             Me.UserContext = KojUserContext
-            FormController.Instance.Open("frmKojYoshiki", Me, Nothing)
-            Me.UserContext = ZaiUserContext
+            Try
+                FormController.Instance.Open("frmKojYoshiki", Me, Nothing)
+            Finally
+                Me.UserContext = ZaiUserContext
+            End Try
         Catch ex As Exception
             UIUtil.ShowErrorMessage("個人決算帳表出力様式登録・訂正ボタン押下時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -612,8 +633,11 @@ Partial Public Class frmZaiFwMenu
 
             'フォームコントローラーを使用するように変更
             Me.UserContext = KojUserContext
-            FormController.Instance.Open("frmKojTeiOut", Me, Nothing)
-            Me.UserContext = ZaiUserContext
+            Try
+                FormController.Instance.Open("frmKojTeiOut", Me, Nothing)
+            Finally
+                Me.UserContext = ZaiUserContext
+            End Try
         Catch ex As Exception
             UIUtil.ShowErrorMessage("個人決算提出資料出力ボタン押下時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -634,8 +658,11 @@ Partial Public Class frmZaiFwMenu
 
             'フォームコントローラーを使用するように変更
             Me.UserContext = KojUserContext
-            FormController.Instance.Open("frmKojGenOut", Me, Nothing)
-            Me.UserContext = ZaiUserContext
+            Try
+                FormController.Instance.Open("frmKojGenOut", Me, Nothing)
+            Finally
+                Me.UserContext = ZaiUserContext
+            End Try
         Catch ex As Exception
             UIUtil.ShowErrorMessage("個人決算減価償却費の内訳表出力ボタン押下時の処理でエラーが発生しました。", ex)
         End Try
