@@ -422,7 +422,7 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
             ' The integer part gets thousands separators and the fraction is appended as typed.
             ' For example, "1234567.5" shows as "1,234,567.5", and "1234" shows as "1,234."
             ' because the dot is always written.
-            lblCalculatorDisplayKingaku.Text = String.Format("{0:#,##0}.{1}", NullReplace.NDec(values(0)), If(values.Length > 1, values(1), ""))
+            lblCalculatorDisplayKingaku.Text = If(values(0).TrimStart().StartsWith("-") AndAlso NullReplace.NDec(values(0)) = 0D, "-", "") & String.Format("{0:#,##0}.{1}", NullReplace.NDec(values(0)), If(values.Length > 1, values(1), ""))
         Catch ex As Exception
         End Try
     End Sub
