@@ -1575,8 +1575,8 @@ Partial Public Class frmZaiSpShiwakeSearchShiji
             Else
                 ' The item text is split at colons. If the first segment is a single space or "*",
                 ' that segment is saved as it is. Otherwise the item must contain a colon, and the
-                ' text after the first colon is saved, e.g. "A:B" saves "B".
-                Dim tokureiSplit() As String = cmbTokurei.SelectedItem.Content.ToString.Split(":"c)
+                ' text after the first colon is saved whole, e.g. "A:B" saves "B" and "A:B:C" saves "B:C".
+                Dim tokureiSplit() As String = cmbTokurei.SelectedItem.Content.ToString.Split(New Char() {":"c}, 2)
                 Select Case tokureiSplit(0)
                     Case Space(1), "*"
                         MyDataHolder.SearchShiji.TokureiName = tokureiSplit(0)
