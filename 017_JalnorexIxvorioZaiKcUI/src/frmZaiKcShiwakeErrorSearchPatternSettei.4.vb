@@ -266,9 +266,9 @@ Partial Public Class frmZaiKcShiwakeErrorSearchPatternSettei
 
                 ' Split on ':' turns the item text "X:Y" into str(0)="X" and str(1)="Y". When
                 ' the first part is a single space or "*", that part is stored instead of the
-                ' name. With "X:Y:Z" only "Y" is kept. Text without a colon yields only
+                ' name. With "X:Y:Z", "Y:Z" is kept whole. Text without a colon yields only
                 ' str(0), so it must start with a space or "*" to avoid reading str(1).
-                str = s.Split(delimiter)
+                str = s.Split(delimiter, 2)
                 If str(0) = Space(1) OrElse str(0) = "*" Then
                     .TokureiName = str(0)
                 Else
