@@ -403,9 +403,9 @@ Partial Public Class frmZaiGtSearchMotochoShiji
             Me.SearchMotochoShijiHolder.TokureiName = String.Empty
 
         Else
-            ' Every item except index 0 must have the form "prefix:name". Only the text up to the
-            ' second colon is kept. For example, "*:A" stores "*", and "1:B" stores "B".
-            Dim kencnk As String() = Me.cmbTokurei.SelectedItem.Content.ToString().Split(":"c)
+            ' Every item except index 0 must have the form "prefix:name". The name after the first
+            ' colon is kept whole. For example, "*:A" stores "*", and "1:B" stores "B".
+            Dim kencnk As String() = Me.cmbTokurei.SelectedItem.Content.ToString().Split(New Char() {":"c}, 2)
 
             Select Case kencnk(0)
                 Case Space(1), "*"
