@@ -162,7 +162,7 @@ Partial Public Class frmZaiSwMotochoHyojiShiji
             Dim strSearchString As String = cmbTokurei.SelectedItem.Content.ToString
             ' Items other than blank or "*" must contain a colon, because index 1 is read with no
             ' length check. For content "X:Y" the name is "Y".
-            Dim strSearchStrings() As String = strSearchString.Split(CChar(":"))
+            Dim strSearchStrings() As String = strSearchString.Split(New Char() {CChar(":")}, 2)
             Select Case strSearchStrings(0)
                 Case Space(1), "*"
                     data.TokureiName = strSearchStrings(0)
@@ -484,7 +484,7 @@ Partial Public Class frmZaiSwMotochoHyojiShiji
                 seachPatternRow.TokureiName = String.Empty
             Else
                 Dim strSearchString As String = cmbTokurei.SelectedItem.Content.ToString
-                Dim strSearchStrings() As String = strSearchString.Split(CChar(":"))
+                Dim strSearchStrings() As String = strSearchString.Split(New Char() {CChar(":")}, 2)
                 Select Case strSearchStrings(0)
                     Case Space(1), "*"
                         seachPatternRow.TokureiName = strSearchStrings(0)
