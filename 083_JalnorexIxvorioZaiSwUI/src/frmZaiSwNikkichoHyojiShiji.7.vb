@@ -365,7 +365,7 @@ Partial Public Class frmZaiSwNikkichoHyojiShiji
             ' Item text is split on ':'. A first part of a single space or "*" is stored as it is;
             ' otherwise the text after the first colon is stored, for example "A:name" gives
             ' "name", so such items must contain a colon.
-            tokureiName = Me.cmbTokurei.SelectedItem.Content.ToString().Split(":"c)
+            tokureiName = Me.cmbTokurei.SelectedItem.Content.ToString().Split(New Char() {":"c}, 2)
 
             Select Case tokureiName(0)
                 Case Space(1), "*"
