@@ -243,9 +243,9 @@ Partial Public Class frmZaiSwNikkichoHyojiShiji
         Else
             Dim pKey() As String
             ' The item text is split on ':'. When the first part is a single space or "*", that
-            ' part itself is stored. Otherwise the text between the first and second colon is
-            ' stored, so "01:name:x" stores "name".
-            pKey = cmbTokurei.SelectedItem.Content.ToString().Split(CType(":", Char))
+            ' part itself is stored. Otherwise the text after the first colon is stored whole,
+            ' so "01:name:x" stores "name:x".
+            pKey = cmbTokurei.SelectedItem.Content.ToString().Split(New Char() {CType(":", Char)}, 2)
             Select Case pKey(0)
                 Case Space(1), "*"
                     dataRow.TokureiName = pKey(0)
