@@ -250,10 +250,10 @@ Partial Public Class frmZaiSwRenzokuSearchShiji
             rowNikkiChoRenzokuSearchPattern.SetTokureiNameNull()
         Else
             'コンボの内容から、処理コードを取得し、特例にセットする。
-            TokureiName = cmbTokurei.SelectedItem.Content.ToString().Split(CChar(":")) '"銀行-郵便:002:01"の場合
+            TokureiName = cmbTokurei.SelectedItem.Content.ToString().Split(New Char() {CChar(":")}, 2) '"銀行-郵便:002:01"の場合
             ' The first segment is stored as is when it is a single space or "*"; otherwise
-            ' the second segment is stored. For "銀行-郵便:002:01" the split gives {"銀行-郵便",
-            ' "002", "01"}, so "002" is stored. Item text that reaches the Case Else branch
+            ' the rest after the first colon is stored whole. For "3:name:x" the split gives {"3",
+            ' "name:x"}, so "name:x" is stored. Item text that reaches the Case Else branch
             ' must contain at least one colon, or TokureiName(1) throws.
             Select Case TokureiName(0)
                 Case Space(1), "*"
