@@ -407,7 +407,7 @@ Public Class frmZaiFtSetMappingBankFile
             TargetRow.NSeikyuKbn = If(cboSeikyuKbn.SelectedIndex = 0, Nothing, CStr(cboSeikyuKbn.SelectedIndex - 1))
 
             '帳簿のみ保存の特例
-            TargetRow.NTokureiName = If(cboTokurei.SelectedIndex <> 0, CStr(DirectCast(cboTokurei.SelectedItem, ListItemBase).Content).Split(":"c)(1), Nothing)
+            TargetRow.NTokureiName = If(cboTokurei.SelectedIndex <> 0, CStr(DirectCast(cboTokurei.SelectedItem, ListItemBase).Content).Split(New Char() {":"c}, 2)(1), Nothing)
 
             ' New rows are added to the table. An existing row has AcceptChanges called on it,
             ' which resets its RowState to Unchanged, so its edits do not show as Modified.
