@@ -92,9 +92,9 @@ Partial Public Class frmZaiMsKeyTekiyoInput
         If value.Trim() = String.Empty OrElse value.IndexOf(":") = -1 Then
             Return String.Empty
         End If
-        ' Returns only the text between the first and second colon, e.g. "1 :Foo" gives "Foo";
-        ' a name containing ":" is cut short.
-        Return value.Split(":")(1)
+        ' Returns the text after the first colon, e.g. "1 :Foo" gives "Foo";
+        ' a name containing ":" is kept whole.
+        Return value.Split(New Char() {":"c}, 2)(1)
     End Function
 
 #End Region
