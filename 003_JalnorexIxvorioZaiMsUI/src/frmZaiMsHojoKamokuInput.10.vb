@@ -295,7 +295,7 @@ Partial Public Class frmZaiMsHojoKamokuInput
             ' be Nothing, because Trim is called on it.
             Return String.Empty
         End If
-        ' Only the second segment is returned, so for "a:b:c" the result is "b".
-        Return value.Split(":"c)(1)
+        ' The text after the first colon is returned, so for "a:b:c" the result is "b:c".
+        Return value.Split(New Char() {":"c}, 2)(1)
     End Function
 End Class
