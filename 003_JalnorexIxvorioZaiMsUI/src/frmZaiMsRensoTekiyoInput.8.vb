@@ -66,7 +66,7 @@ Partial Public Class frmZaiMsRensoTekiyoInput
     Private Function GetComboItemName(ByVal value As String) As String
         ' Blank or colon-less text yields an empty name rather than an index error.
         If value.Trim() = String.Empty OrElse value.IndexOf(":") = -1 Then Return String.Empty
-        Return value.Split(":"c)(1)
+        Return value.Split(New Char() {":"c}, 2)(1)
     End Function
 
 End Class
