@@ -1901,9 +1901,9 @@ Partial Public Class frmZaiMsCodeTekiyoInput
         If value.Trim() = String.Empty OrElse value.IndexOf(":") = -1 Then
             Return String.Empty
         End If
-        ' Returns the text between the first and second colons, so "1 :X" gives "X". A name
-        ' containing a colon is cut at that colon. Text with no colon gives an empty string.
-        Return value.Split(":"c)(1)
+        ' Returns the text after the first colon, so "1 :X" gives "X". A name
+        ' containing a colon is kept whole. Text with no colon gives an empty string.
+        Return value.Split(New Char() {":"c}, 2)(1)
     End Function
 
     ''' <summary>
