@@ -213,9 +213,9 @@ Partial Public Class frmZaiMsRensoTekiyoGenponInput
             Return String.Empty
         End If
 
-        ' Only the second segment is returned, so "1:A:B" yields "A". The value must not be
+        ' The text after the first colon is returned, so "1:A:B" yields "A:B". The value must not be
         ' Nothing, because Trim is called on it.
-        Return value.Split(":"c)(1)
+        Return value.Split(New Char() {":"c}, 2)(1)
 
     End Function
 
