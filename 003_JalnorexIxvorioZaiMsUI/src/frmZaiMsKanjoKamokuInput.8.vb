@@ -186,9 +186,9 @@ Partial Public Class frmZaiMsKanjoKamokuInput
         ' without a colon, gives an empty string.
         If value.Trim = String.Empty OrElse value.IndexOf(":") = -1 Then Return String.Empty
 
-        ' Returns only the text between the first and second colon, so a name that contains a
-        ' colon is cut short.
-        Return value.Split(":"c)(1)
+        ' Returns the text after the first colon, so a name that contains a
+        ' colon is kept whole.
+        Return value.Split(New Char() {":"c}, 2)(1)
 
     End Function
 #End Region
