@@ -2979,9 +2979,9 @@ Partial Public Class frmZaiMsKanjoKamokuGenponInput
             Return String.Empty
         End If
 
-        ' Only the part after the first colon and before any second colon is returned. For example
-        ' "5 :AB:C" gives "AB", so a name containing ":" no longer matches its master entry.
-        Return value.Split(":"c)(1)
+        ' The part after the first colon is returned whole. For example
+        ' "5 :AB:C" gives "AB:C", so a name containing ":" still matches its master entry.
+        Return value.Split(New Char() {":"c}, 2)(1)
 
     End Function
 
