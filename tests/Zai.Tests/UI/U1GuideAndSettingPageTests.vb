@@ -194,6 +194,67 @@ Public Class U1GuideAndSettingPageTests
     End Sub
 
     ''' <summary>
+    ''' The detailed slip search before 2023-10-01 (its special-case group disabled): a saved special case is
+    ''' not left selected in the disabled combo, and the conditions it hands back carry none.
+    ''' </summary>
+    <Fact>
+    Public Sub DetailedSlipSearchBeforeTheCutoffDropsASavedSpecialCase()
+        Dim selected As Integer = -1
+        Dim handedBack As String = Nothing
+        Dim failure As String = Nothing
+        UiThread.Run(Sub()
+                         failure = Watch(Sub(menu, mark)
+                                             Using search As New ZaiFwSlipSearch() With {.TokureiName = "*"}, dialog As New frmZaiFwDetailedSlipSearch() With {.UserContext = menu.UserContext}
+                                                 dialog.SlipSearch = search
+                                                 dialog.TargetDate = #9/30/2023#
+                                                 dialog.Show(menu)
+                                                 Application.DoEvents()
+                                                 selected = CInt(CallByName(dialog.Controls.Find("cmbTokurei", True)(0), "SelectedIndex", CallType.Get))
+                                                 GetType(frmZaiFwDetailedSlipSearch).GetMethod("IntoProperty", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dialog, Nothing)
+                                                 handedBack = search.TokureiName
+                                                 dialog.Close()
+                                                 Application.DoEvents()
+                                             End Using
+                                         End Sub)
+                     End Sub)
+        Assert.True(failure Is Nothing, failure)
+        Assert.Equal(0, selected)
+        Assert.Equal(String.Empty, handedBack)
+    End Sub
+
+    ''' <summary>
+    ''' The detailed slip search hands back a special case whose name holds a colon of its own whole, so
+    ''' the search matches the slips that carry that name.
+    ''' </summary>
+    <Fact>
+    Public Sub DetailedSlipSearchKeepsASpecialCaseNameWithAColonWhole()
+        Const Name As String = "公共交通機関:3万円未満"
+        Dim handedBack As String = Nothing
+        Dim failure As String = Nothing
+        Db.Exec("INSERT INTO M_ZaiInvoiceTokureiInfo (JimushoID, Renban, TokureiName, CheckType) VALUES ('0001', 901, @p0, '0')", Name)
+        Try
+            UiThread.Run(Sub()
+                             failure = Watch(Sub(menu, mark)
+                                                 Using search As New ZaiFwSlipSearch() With {.TokureiName = Name}, dialog As New frmZaiFwDetailedSlipSearch() With {.UserContext = menu.UserContext}
+                                                     dialog.SlipSearch = search
+                                                     dialog.TargetDate = #4/30/2026#
+                                                     dialog.Show(menu)
+                                                     Application.DoEvents()
+                                                     GetType(frmZaiFwDetailedSlipSearch).GetMethod("IntoProperty", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dialog, Nothing)
+                                                     handedBack = search.TokureiName
+                                                     dialog.Close()
+                                                     Application.DoEvents()
+                                                 End Using
+                                             End Sub)
+                         End Sub)
+        Finally
+            Db.Exec("DELETE FROM M_ZaiInvoiceTokureiInfo WHERE JimushoID = '0001' AND Renban = 901")
+        End Try
+        Assert.True(failure Is Nothing, failure)
+        Assert.Equal(Name, handedBack)
+    End Sub
+
+    ''' <summary>
     ''' mnuFwUserMenuSettei does its work: a select number typed into a slot of the user-menu list is stored
     ''' under that slot when the screen closes (Closing saves a valid list), with the menu ID it names, and
     ''' the user menu reads it back. The rows and the unit flag written are put back in Finally.
