@@ -56,6 +56,36 @@ Public Class UIBaseRuleTests
         Assert.Equal(DialogResult.Cancel, r.Result)
     End Sub
 
+    ''' <summary>
+    ''' A progress window shown while another of the same screen is open (a screen's Load under UseProgress
+    ''' showing its own) takes that one's place: once the screen closes its progress, none stays on screen.
+    ''' </summary>
+    <Fact>
+    Public Sub ASecondProgressWindowLeavesNoneBehindWhenClosed()
+        Dim left As Integer = -1
+        Dim failure As String = ui.Run(Function()
+                                           Dim menu As frmZaiFwMenu = Program.CreateMenu()
+                                           Dim host As New frmZaiFwFormBase() With {.UserContext = menu.UserContext}
+                                           Try
+                                               host.Show()
+                                               Application.DoEvents()
+                                               Dim before As Integer = Application.OpenForms.OfType(Of JalnorexProgressDialog)().Count(Function(f) f.Visible)
+                                               host.ShowProgress("ロード", "起動中です…")
+                                               host.ShowProgress()
+                                               host.CloseProgress()
+                                               Application.DoEvents()
+                                               left = Application.OpenForms.OfType(Of JalnorexProgressDialog)().Count(Function(f) f.Visible) - before
+                                           Finally
+                                               host.Dispose()
+                                               menu.Dispose()
+                                               Application.DoEvents()
+                                           End Try
+                                           Return Nothing
+                                       End Function, TimeSpan.FromSeconds(90))
+        Assert.True(failure Is Nothing, failure)
+        Assert.Equal(0, left)
+    End Sub
+
     Private Shared Function Editor(f As Form, name As String) As Object
         Return f.Controls.Find(name, True).Single()
     End Function
