@@ -124,7 +124,7 @@ Partial Public Class frmZaiSwSuitochoInput
             Dim validSeikyuKbnData As ZaiFwSeikyuKbnData = SeikyuKbnData.FirstOrDefault(Function(d) d.SeikyuKbn = uclAitekataSeikyuKbn.DBValue)
             ' If the selection's Remarks differ from the entry for the current code, the code is
             ' rewritten and its colour reset.
-            If Not selectSeikyuKbnData Is Nothing AndAlso validSeikyuKbnData.Remarks <> selectSeikyuKbnData.Remarks Then
+            If Not selectSeikyuKbnData Is Nothing AndAlso Not validSeikyuKbnData Is Nothing AndAlso validSeikyuKbnData.Remarks <> selectSeikyuKbnData.Remarks Then
                 uclAitekataSeikyuKbn.DBValue = validSeikyuKbnData.SeikyuKbn
                 SetSeikyuKbnBackColor("")
             End If
