@@ -412,8 +412,8 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
 
             ' Tab leaves isProcessed False, so the key is reported as unhandled even though
             ' focus has already moved.
-            Me.SelectNextControl(Me.chkNaibuTorihikiKbn, True, True, True, True)
             isForwardTabMove = True
+            Me.SelectNextControl(Me.chkNaibuTorihikiKbn, True, True, True, True)
 
         ElseIf keyData = Keys.Shift + Keys.Tab Then
 
