@@ -467,10 +467,10 @@ Partial Public Class frmZaiSwTekiyoInput
             '　摘要特例名
             If Me.cmbRensoTokurei.Enabled AndAlso CType(Me.cmbRensoTokurei, GrapeCity.Win.Input.Combo).SelectedIndex > 0 Then
                 ' The special-case name is the text after the first colon of the item content.
-                ' "A:B" stores "B", and "A:B:C" also stores "B". Content with no colon has no
+                ' "A:B" stores "B", and "A:B:C" stores "B:C". Content with no colon has no
                 ' element 1 and throws IndexOutOfRangeException. Item 0 or a disabled combo stores
                 ' null.
-                newM_ZaiTekiyoRensoRow.TokureiName = CType(Me.cmbRensoTokurei, GrapeCity.Win.Input.Combo).SelectedItem.Content.ToString.Split(CChar(":"))(1)
+                newM_ZaiTekiyoRensoRow.TokureiName = CType(Me.cmbRensoTokurei, GrapeCity.Win.Input.Combo).SelectedItem.Content.ToString.Split(New Char() {CChar(":")}, 2)(1)
             Else
                 newM_ZaiTekiyoRensoRow.SetTokureiNameNull()
             End If
@@ -583,7 +583,7 @@ Partial Public Class frmZaiSwTekiyoInput
             End If
             '摘要特例名
             If Me.cmbKeyTokurei.Enabled AndAlso CType(Me.cmbKeyTokurei, GrapeCity.Win.Input.Combo).SelectedIndex <> 0 Then
-                newM_ZaiTekiyoKeyMeisaiRow.TokureiName = CType(Me.cmbKeyTokurei, GrapeCity.Win.Input.Combo).SelectedItem.Content.ToString.Split(CChar(":"))(1)
+                newM_ZaiTekiyoKeyMeisaiRow.TokureiName = CType(Me.cmbKeyTokurei, GrapeCity.Win.Input.Combo).SelectedItem.Content.ToString.Split(New Char() {CChar(":")}, 2)(1)
             Else
                 newM_ZaiTekiyoKeyMeisaiRow.SetTokureiNameNull()
             End If
@@ -650,7 +650,7 @@ Partial Public Class frmZaiSwTekiyoInput
             End If
             '摘要特例名
             If Me.cmbCodeTokurei.Enabled AndAlso CType(Me.cmbCodeTokurei, GrapeCity.Win.Input.Combo).SelectedIndex <> 0 Then
-                newM_ZaiTekiyoCodeRow.TokureiName = CType(Me.cmbCodeTokurei, GrapeCity.Win.Input.Combo).SelectedItem.Content.ToString.Split(CChar(":"))(1)
+                newM_ZaiTekiyoCodeRow.TokureiName = CType(Me.cmbCodeTokurei, GrapeCity.Win.Input.Combo).SelectedItem.Content.ToString.Split(New Char() {CChar(":")}, 2)(1)
             Else
                 newM_ZaiTekiyoCodeRow.SetTokureiNameNull()
             End If
