@@ -67,16 +67,9 @@ Partial Public Class ZaiBmSonnekiOutputCreateLogic
         '期首月をセット
         monthCount = bmSonnekiInputData.TsukisuFrom
 
-        ' Both sums below cover every row of this SetteiKbn. zenshaNinzu is taken here for
-        ' TsukisuFrom and again for each month inside the month loop. DBNull month
-        ' values are skipped.
+        ' Both sums below cover every row of this SetteiKbn. zenshaNinzu is taken for each
+        ' month inside the month loop, skipping DBNull months; all13Ninzu is taken here.
         allZenshaNinzuMenseki = bumonNinzu.M_ZaiBumonNinzuMenseki.Select("SetteiKbn = " & headerFlag)
-        For n = 0 To allZenshaNinzuMenseki.Length - 1
-            If Not allZenshaNinzuMenseki(n)("Tsuki" & monthCount) Is DBNull.Value Then
-                zenshaNinzu = zenshaNinzu + DirectCast(allZenshaNinzuMenseki(n)("Tsuki" & monthCount), Decimal)
-            End If
-        Next
-
         For n = 0 To allZenshaNinzuMenseki.Length - 1
             all13Ninzu = all13Ninzu + allZenshaNinzuMenseki(n).Tsuki13
         Next
