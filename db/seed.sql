@@ -988,7 +988,7 @@ INSERT INTO M_ZaiShiwakeDataExportKomoku (JimushoID, ExportKomokuID, ExportKomok
 INSERT INTO M_ZaiShiwakeDataExportKomoku (JimushoID, ExportKomokuID, ExportKomokuName, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'53', N'貸方仮受消費税', N'zai01', N'2026-04-01');
 INSERT INTO M_ZaiShiwakeDataExportKomoku (JimushoID, ExportKomokuID, ExportKomokuName, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'54', N'貸方仮払消費税', N'zai01', N'2026-04-01');
 
--- ===== issue 17 (what every screen shows): the message master (M_FwkMessage, read by every message box through
+-- ===== what every screen shows: the message master (M_FwkMessage, read by every message box through
 -- FwkMessageInfoLogic; {key} stands for the caller's parameter of that name), one short sentence per message ID the code
 -- shows, written from the ID's words and its caller's comment
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Zai_Con_CfKeisanKikanSettei2Time', N'', N'計算期間を {gg1}{yy1}年{mm1}月{dd1}日～{gg2}{yy2}年{mm2}月{dd2}日（{ki1}）から {gg3}{yy3}年{mm3}月{dd3}日～{gg4}{yy4}年{mm4}月{dd4}日（{ki2}）に変更します。よろしいですか？', N'zai01', N'2026-04-01');
@@ -1406,7 +1406,7 @@ INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUs
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Shz_Err_TokureiChofuku', N'', N'軽減税率の特例5-2は他の特例と同時に選べません。', N'zai01', N'2026-04-01');
 INSERT INTO M_FwkMessage (MessageID, MessageTitle, MessageContents, LastUpdateUserID, LastUpdateTime) VALUES (N'Shz_Err_Tokurei_K_UriageOver', N'', N'課税売上高が5千万円を超えるため軽減税率の特例は使えません。', N'zai01', N'2026-04-01');
 
--- ===== issue 17: the report list (帳票名/部数) of every print screen: GroupCode as the screen asks for it (its Designer's
+-- ===== the report list (帳票名/部数) of every print screen: GroupCode as the screen asks for it (its Designer's
 -- GroupCode, or the codes its Load and option handlers pass to GetReportList), ClassName1 the report edit class its code
 -- prints (the name its code compares or adds, else the edit class of the group's name), FormName the report's name in
 -- words (the screen's title or the code's comment on the code); one copy comes from the list's own default
@@ -1540,7 +1540,7 @@ UPDATE M_FwkReportList SET FormName = N'消費税計算内訳表(売上の返還
 UPDATE M_FwkReportList SET FormName = N'消費税計算内訳表(貸倒)' WHERE GroupCode = N'ShKeisanKashidaore';
 UPDATE M_FwkReportList SET FormName = N'消費税計算内訳表(課税仕入明細)' WHERE GroupCode = N'ShKeisanKazeiShiireMeisai';
 
--- ===== issue 17: the menu buttons' words: the menu rows named by their MenuID, named by the screen's own title (its
+-- ===== the menu buttons' words: the menu rows named by their MenuID, named by the screen's own title (its
 -- Designer or code: 日計表作成, スマート・ストレージ取込) or else the words the code gives the button's job (the method's
 -- comment 経営自己診断, the page's comment 金融機関格付要素出力, the class comment スマート請求(売掛金入力))
 UPDATE M_ZaiMenuControl SET MenuName = N'経営自己診断' WHERE JimushoID = N'0001' AND MenuID = N'mnuKbKeieiJikoShindan';
@@ -1551,7 +1551,7 @@ UPDATE M_ZaiMenuControl SET MenuName = N'BillOneファイル取込' WHERE Jimush
 UPDATE M_ZaiMenuControl SET MenuName = N'日計表作成' WHERE JimushoID = N'0001' AND MenuID = N'mnuSwNikkeiHyo';
 UPDATE M_ZaiMenuControl SET MenuName = N'端末環境設定' WHERE JimushoID = N'0001' AND MenuID = N'mnuCmmMachineSetting';
 
--- ===== issue 17: the journal screens' menu bar (089 ZaiFwShiwakeMenu: an item's Designer text is its MenuID, its shown
+-- ===== the journal screens' menu bar (089 ZaiFwShiwakeMenu: an item's Designer text is its MenuID, its shown
 -- words are the row's MenuName): one row per item, named by the screen its item opens (its title, or the menu row of
 -- the same job) or, for the drop-downs, by what they hold; every edition flag and sub-input allowed, as the menu rows
 INSERT INTO M_ZaiMenuBarControl (JimushoID, MenuID, MenuName, MenuFlg1, MenuFlg2, MenuFlg3, MenuFlg4, MenuFlg5, MenuFlg6, MenuFlg7, MenuFlg8, MenuFlg9, Option1, Option2, Option3, Option4, Option5, SubInputKbn, LastUpdateUserID, LastUpdateTime) VALUES (N'0001', N'mnuDisplay', N'表示', 1, 1, 1, 1, 1, 1, 1, 1, 1, 0, 0, 0, 0, 0, 1, N'zai01', N'2026-04-01');

@@ -10,7 +10,7 @@ Friend Module UiThread
     ''' <summary>
     ''' At the end of the run xunit unloads the tests' domain, and Mono then aborts its threads and finalizes every object
     ''' left in it: this thread, never ended, was still running its forms then, and a host crashed there after all its
-    ''' tests passed ("double free or corruption (out)", stop 92). The thread is ended first, as the menu test's own one
+    ''' tests passed ("double free or corruption (out)"). The thread is ended first, as the menu test's own one
     ''' is at the end of its class.
     ''' </summary>
     Sub New()

@@ -140,7 +140,7 @@ Public Class BBmZandakaInputJobTests
             ClientSettings.Restore(departments, bumonKanri)
         End Try
         ' (job.Errors is not asserted here: the month 4 disables the unit choice the focus passes, and Mono's focus message
-        ' on its panel logs "Cannot activate invisible or disabled control", issue 47's 08-42 item, mended apart)
+        ' on its panel logs "Cannot activate invisible or disabled control")
         Assert.Equal("511 column 4", listed)
         Assert.Equal(before, shown)
         Assert.Equal(0, CInt(stored))
