@@ -495,9 +495,9 @@ Partial Public Class ZaiBmGyosekiHyokaOutputCreateLogic
             bumonGyosekiHyokaOutputHeaderRow.ToJigyoNendoDD = jigyoNendoToEra.Day    '事業年度（終了日）
             ' Only a row with YukoKbn = 1 for this month counts, and the first one is used. If
             ' none exists, the submission era, year and month stay unset.
-            Dim chimonTsukisuRow() As CZaiTsukisuData.C_ZaiTsukisuRow = DirectCast(tsukisuData.C_ZaiTsukisu.Select(String.Format("Tsukisu = {0} AND YukoKbn = 1", renban)), CZaiTsukisuData.C_ZaiTsukisuRow())
-            If chimonTsukisuRow.Length <> 0 Then
-                Dim teishutsuYearMonth As JapaneseEra = dateUtility.ToJapaneseEra(chimonTsukisuRow(0).KikanTo)
+            Dim tsukisuRows() As CZaiTsukisuData.C_ZaiTsukisuRow = DirectCast(tsukisuData.C_ZaiTsukisu.Select(String.Format("Tsukisu = {0} AND YukoKbn = 1", renban)), CZaiTsukisuData.C_ZaiTsukisuRow())
+            If tsukisuRows.Length <> 0 Then
+                Dim teishutsuYearMonth As JapaneseEra = dateUtility.ToJapaneseEra(tsukisuRows(0).KikanTo)
                 bumonGyosekiHyokaOutputHeaderRow.TeishutsuEra = teishutsuYearMonth.Era          ' 提出年月（年号）
                 bumonGyosekiHyokaOutputHeaderRow.TeishutsuNen = teishutsuYearMonth.Year         ' 提出年月（年）
                 bumonGyosekiHyokaOutputHeaderRow.TeishutsuTsuki = teishutsuYearMonth.Month      ' 提出年月（月）
