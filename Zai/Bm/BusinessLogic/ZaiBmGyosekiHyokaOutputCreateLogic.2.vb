@@ -23,32 +23,32 @@ Partial Public Class ZaiBmGyosekiHyokaOutputCreateLogic
     Public Function CreateReportData(ByVal userContext As UserContextData, ByVal gyosekiHyokaInputData As ZaiBmGyosekiHyokaInputData) As ZaiBmGyosekiHyokaOutputResultData
         ' The result object is built up through the method and replaced by the error or
         ' no-department result on each early exit.
-        Dim zaiFwCoaTsukiChohyoOutputResultData As New ZaiBmGyosekiHyokaOutputResultData
+        Dim gyosekiHyokaOutputResultData As New ZaiBmGyosekiHyokaOutputResultData
 
         '帳票スタイル情報取得処理
         Dim zaiOutputStyleDac As New ZaiOutputStyleDac
-        zaiFwCoaTsukiChohyoOutputResultData.OutputStyleDs = _
+        gyosekiHyokaOutputResultData.OutputStyleDs = _
              zaiOutputStyleDac.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID, _
                 Nothing, Nothing, 0)
 
-        zaiFwCoaTsukiChohyoOutputResultData.OutputDataFlg = False
+        gyosekiHyokaOutputResultData.OutputDataFlg = False
 
         '対象月数を取得する
         Dim zaiFwTsukisuCalcLogic As New ZaiFwTsukisuCalcLogic
         Dim zaiTsukisuData As CZaiTsukisuData = zaiFwTsukisuCalcLogic.GetTsukiInfo(userContext, gyosekiHyokaInputData.KiKbn)
         ' Each early exit returns MakeErrorResultData, with OutputDataFlg still False.
         If zaiTsukisuData.C_ZaiTsukisu.Count = 0 Then
-            zaiFwCoaTsukiChohyoOutputResultData = _
-                Me.MakeErrorResultData(zaiFwCoaTsukiChohyoOutputResultData)
-            Return zaiFwCoaTsukiChohyoOutputResultData
+            gyosekiHyokaOutputResultData = _
+                Me.MakeErrorResultData(gyosekiHyokaOutputResultData)
+            Return gyosekiHyokaOutputResultData
         End If
 
         '会計期間マスタから対象の会計期間の情報を取得する
         Dim zaiFw6JigyoNendoData() As ZaiFw6JigyoNendoData = zaiFwTsukisuCalcLogic.GetJigyoNendo(userContext)
         If zaiFw6JigyoNendoData Is Nothing OrElse zaiFw6JigyoNendoData.Length = 0 Then
-            zaiFwCoaTsukiChohyoOutputResultData = _
-                Me.MakeErrorResultData(zaiFwCoaTsukiChohyoOutputResultData)
-            Return zaiFwCoaTsukiChohyoOutputResultData
+            gyosekiHyokaOutputResultData = _
+                Me.MakeErrorResultData(gyosekiHyokaOutputResultData)
+            Return gyosekiHyokaOutputResultData
         End If
 
         Dim jigyoNendoData As ZaiFw6JigyoNendoData = Nothing
@@ -64,9 +64,9 @@ Partial Public Class ZaiBmGyosekiHyokaOutputCreateLogic
         Next
 
         If jigyoNendoData Is Nothing Then
-            zaiFwCoaTsukiChohyoOutputResultData = _
-                Me.MakeErrorResultData(zaiFwCoaTsukiChohyoOutputResultData)
-            Return zaiFwCoaTsukiChohyoOutputResultData
+            gyosekiHyokaOutputResultData = _
+                Me.MakeErrorResultData(gyosekiHyokaOutputResultData)
+            Return gyosekiHyokaOutputResultData
         End If
 
         '事業所情報マスタ取得
@@ -80,9 +80,9 @@ Partial Public Class ZaiBmGyosekiHyokaOutputCreateLogic
         Dim vzaiChohyoOrderExData = GetChohyoOrderExData(userContext)
 
         If vzaiChohyoOrderExData.V_ZaiChohyoOrderEx.Count = 0 Then
-            zaiFwCoaTsukiChohyoOutputResultData = _
-                Me.MakeErrorResultData(zaiFwCoaTsukiChohyoOutputResultData)
-            Return zaiFwCoaTsukiChohyoOutputResultData
+            gyosekiHyokaOutputResultData = _
+                Me.MakeErrorResultData(gyosekiHyokaOutputResultData)
+            Return gyosekiHyokaOutputResultData
         End If
 
         '（科目残高)科目累計残高情報取得
@@ -211,9 +211,9 @@ Partial Public Class ZaiBmGyosekiHyokaOutputCreateLogic
         ' An empty department list is not an error. It produces the no-department result
         ' instead.
         If bumonData.M_CmmZaiKomonsakiBumonInfo.Count = 0 Then
-            zaiFwCoaTsukiChohyoOutputResultData = MakeNoBumonResultData(userContext, gyosekiHyokaInputData, zaiTsukisuData, _
-                                                    jigyoNendoData, cmmJimushoInfoData, zaiFwCoaTsukiChohyoOutputResultData)
-            Return zaiFwCoaTsukiChohyoOutputResultData
+            gyosekiHyokaOutputResultData = MakeNoBumonResultData(userContext, gyosekiHyokaInputData, zaiTsukisuData, _
+                                                    jigyoNendoData, cmmJimushoInfoData, gyosekiHyokaOutputResultData)
+            Return gyosekiHyokaOutputResultData
         ElseIf shukeiHoho = 1 Then
             ' This first pass only counts pages so that shukesakiAl can be sized. The table it
             ' fills is replaced before the second pass.
@@ -371,7 +371,7 @@ Partial Public Class ZaiBmGyosekiHyokaOutputCreateLogic
         Dim cZaiBumonGyosekiHyokaOutputMeisaiData(headeri) As CZaiBumonGyosekiHyokaOutputMeisaiData
         Dim arrBumonLayout As ArrayList() = MakeBumonLayout(cmmZaiKomonsakiBumonInfoData, gyosekiHyokaInputData, shukeiHoho)
         Dim bumonName As String = String.Empty
-        Dim federow As Boolean = False
+        Dim hasSonotaRow As Boolean = False
 
 
         Dim newRenban As Integer = 0
@@ -474,9 +474,9 @@ Partial Public Class ZaiBmGyosekiHyokaOutputCreateLogic
                     togetsuKingaku = togetsuHenshu - togetsuHenshuHojo
                     ruikeiKingaku = ruikeKari2 - ruikeKariHojo2
 
-                    ' Once one non-zero その他 line is written, federow stays True, including for
+                    ' Once one non-zero その他 line is written, hasSonotaRow stays True, including for
                     ' later months. Every following line is then written even when it is zero.
-                    If federow OrElse togetsuKingaku <> 0 OrElse ruikeiKingaku <> 0 Then
+                    If hasSonotaRow OrElse togetsuKingaku <> 0 OrElse ruikeiKingaku <> 0 Then
                         Dim gyosekihyokaHeaderRow As CZaiBumonGyosekiHyokaOutputHeaderData.C_ZaiBumonGyosekiHyokaOutputHeaderRow = _
                                 cZaiBumonGyosekiHyokaOutputHeaderData(i - gyosekiHyokaInputData.TsukisuFrom).C_ZaiBumonGyosekiHyokaOutputHeader( _
                                 cZaiBumonGyosekiHyokaOutputHeaderData(i - gyosekiHyokaInputData.TsukisuFrom).C_ZaiBumonGyosekiHyokaOutputHeader.Rows.Count - 1)
@@ -545,8 +545,8 @@ Partial Public Class ZaiBmGyosekiHyokaOutputCreateLogic
                             cZaiBumonGyosekiHyokaOutputMeisaiData(j).C_ZaiBumonGyosekiHyokaOutputMeisai.AddC_ZaiBumonGyosekiHyokaOutputMeisaiRow(gyosekiMeisaiRow)
 
 
-                            If Not federow Then
-                                federow = True
+                            If Not hasSonotaRow Then
+                                hasSonotaRow = True
                                 For m2 = 0 To k - 1
                                     gyosekiMeisaiRow = cZaiBumonGyosekiHyokaOutputMeisaiData(j).C_ZaiBumonGyosekiHyokaOutputMeisai.NewC_ZaiBumonGyosekiHyokaOutputMeisaiRow
                                     gyosekiMeisaiRow.Tsukisu = i
@@ -619,7 +619,7 @@ Partial Public Class ZaiBmGyosekiHyokaOutputCreateLogic
             ' Rounding happens first, so a month whose amounts are all below 1000 counts as
             ' having no data. Once one month has data, this check is skipped for the later
             ' months.
-            If zaiFwCoaTsukiChohyoOutputResultData.OutputDataFlg = False Then
+            If gyosekiHyokaOutputResultData.OutputDataFlg = False Then
                 Dim rows() As CZaiBumonGyosekiHyokaOutputMeisaiData.C_ZaiBumonGyosekiHyokaOutputMeisaiRow = _
                     CType(cZaiBumonGyosekiHyokaOutputMeisaiData(j).C_ZaiBumonGyosekiHyokaOutputMeisai.Select(), _
                             CZaiBumonGyosekiHyokaOutputMeisaiData.C_ZaiBumonGyosekiHyokaOutputMeisaiRow())
@@ -637,7 +637,7 @@ Partial Public Class ZaiBmGyosekiHyokaOutputCreateLogic
                             Convert.ToInt32(rows(rowIndex).RuikeiKingaku5) <> 0 OrElse _
                             Convert.ToInt32(rows(rowIndex).TogetsuKingaku6) <> 0 OrElse _
                             Convert.ToInt32(rows(rowIndex).RuikeiKingaku6) <> 0 Then
-                        zaiFwCoaTsukiChohyoOutputResultData.OutputDataFlg = True
+                        gyosekiHyokaOutputResultData.OutputDataFlg = True
                         Exit For
                     End If
                 Next
@@ -645,7 +645,7 @@ Partial Public Class ZaiBmGyosekiHyokaOutputCreateLogic
             End If
         Next
         '帳票データセット作成処理
-        zaiFwCoaTsukiChohyoOutputResultData.GyosekiHyokaOutputHeaderDs = cZaiBumonGyosekiHyokaOutputHeaderData
+        gyosekiHyokaOutputResultData.GyosekiHyokaOutputHeaderDs = cZaiBumonGyosekiHyokaOutputHeaderData
 
 
         ' Select returns an array, so removing rows does not disturb this loop. Only Edaban 1
@@ -677,14 +677,14 @@ Partial Public Class ZaiBmGyosekiHyokaOutputCreateLogic
 
         ' If no amount is non-zero, the detail data sets are not attached and the
         ' no-department result is returned instead.
-        If Not zaiFwCoaTsukiChohyoOutputResultData.OutputDataFlg Then
-            zaiFwCoaTsukiChohyoOutputResultData = _
+        If Not gyosekiHyokaOutputResultData.OutputDataFlg Then
+            gyosekiHyokaOutputResultData = _
               MakeNoBumonResultData(userContext, gyosekiHyokaInputData, zaiTsukisuData, _
-                                     jigyoNendoData, cmmJimushoInfoData, zaiFwCoaTsukiChohyoOutputResultData)
+                                     jigyoNendoData, cmmJimushoInfoData, gyosekiHyokaOutputResultData)
         Else
-            zaiFwCoaTsukiChohyoOutputResultData.GyosekiHyokaOutputMeisaiDs = cZaiBumonGyosekiHyokaOutputMeisaiData
+            gyosekiHyokaOutputResultData.GyosekiHyokaOutputMeisaiDs = cZaiBumonGyosekiHyokaOutputMeisaiData
         End If
-        Return zaiFwCoaTsukiChohyoOutputResultData
+        Return gyosekiHyokaOutputResultData
     End Function
 #End Region
 
