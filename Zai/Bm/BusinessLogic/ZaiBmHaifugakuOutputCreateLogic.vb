@@ -826,13 +826,13 @@ Public Class ZaiBmHaifugakuOutputCreateLogic
         haifuritsuData = New ZaiBumonHaifuritsuDac().SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID, CType(Nothing, SqlClient.SqlConnection), Nothing, 0)
         Dim rows() As ZaiBumonHaifuritsuData.M_ZaiBumonHaifuritsuRow
         ' Pages are numbered from 1 to match the header Renban, and bumonNaibuhaireitu is
-        ' indexed with sevntCount - 1. The page loop runs up to half the header row count,
+        ' indexed with pageNo - 1. The page loop runs up to half the header row count,
         ' because each page has two header rows; for example, 6 header rows give pages 1 to 3.
         Dim haifukauntOfRecord As Integer = 1
         'チューニング20090318 start
-        Dim sevntLineCount As Integer
+        Dim pageCount As Integer
         'チューニング20090318 end
-        Dim dekasuu As Integer
+        Dim bumonCount As Integer
         Dim bumonNaibuhaireitu() As ArrayList
         Dim hairituGokei As Decimal = 0
 
@@ -840,9 +840,9 @@ Public Class ZaiBmHaifugakuOutputCreateLogic
         Dim hairituFlg As String
         Dim bumonFrom As Integer
         Dim gyouKbn As Integer = 0
-        Dim thisShift As Integer
-        Dim thisRensaki As Integer
-        Dim gohiKamokuName As String
+        Dim seizouExCount As Integer
+        Dim sonekiExCount As Integer
+        Dim kamokuName As String
         Dim kamokmei As String
         Dim exData As ArrayList
         Dim bumonHaiReituSyuukei As ArrayList
@@ -850,15 +850,15 @@ Public Class ZaiBmHaifugakuOutputCreateLogic
 
         '製造原価報告書用月別発生額データの取得
         'チューニング20090318 start
-        sevntLineCount = header.C_ZaiBumonHaifugakuOutputHeader.Count / 2
+        pageCount = header.C_ZaiBumonHaifugakuOutputHeader.Count / 2
         'チューニング20090318 end
-        bumonNaibuhaireitu = GetBumonArrayList(sevntLineCount, bumonInfoData)
+        bumonNaibuhaireitu = GetBumonArrayList(pageCount, bumonInfoData)
 
 
         '損益計算書データの作成
         hairituGokei = 0
         'チューニング20090318 start
-        For sevntCount As Integer = haifukauntOfRecord To sevntLineCount
+        For pageNo As Integer = haifukauntOfRecord To pageCount
             'チューニング20090318 end
             '損益計算書データの作成
             'チューニング20090318 start
@@ -872,23 +872,23 @@ Public Class ZaiBmHaifugakuOutputCreateLogic
                 minKamokuCodeChar = String.Empty
                 meisaiNewRow = meisaiData.C_ZaiBumonHaifugakuOutputMeisai.NewC_ZaiBumonHaifugakuOutputMeisaiRow
                 'チューニング20090318 start
-                dekasuu = bumonNaibuhaireitu(sevntCount - 1).Count
+                bumonCount = bumonNaibuhaireitu(pageNo - 1).Count
                 'チューニング20090318 end
 
                 hairituGokei = 0
-                ' There is one GetHaifugaku call per department on the page. setan Mod 6 maps
-                ' setan 1 to 6 onto columns 1 to 6, with 6 Mod 6 = 0 for column 6. dekasuu is
+                ' There is one GetHaifugaku call per department on the page. columnNo Mod 6 maps
+                ' columnNo 1 to 6 onto columns 1 to 6, with 6 Mod 6 = 0 for column 6. bumonCount is
                 ' at most six, because GetBumonArrayList starts a new page at six entries.
-                For setan As Integer = 1 To dekasuu
-                    Select Case setan Mod 6
+                For columnNo As Integer = 1 To bumonCount
+                    Select Case columnNo Mod 6
                         Case 1
                             meisaiNewRow.Tsukisu = tsukisu
-                            meisaiNewRow.Renban = sevntCount
+                            meisaiNewRow.Renban = pageNo
                             meisaiNewRow.TitleKbn = 1
                             ' Column 1 also supplies the line's extra row count (exData(2))
                             ' and the shared-expense department ID (exData(3)). Every column
                             ' of the same line returns the same two values.
-                            exData = GetHaifugaku(tanni, kessanShiwake, shutsuKingaku, userContext, tsukisu, bumonNaibuHaiReituAll, bumonNaibuhaireitu(sevntCount - 1)(0), exCount, bumonInfoData, chohyoOrderExDataForSoneki, bumonGokeiZandakaDataDs)
+                            exData = GetHaifugaku(tanni, kessanShiwake, shutsuKingaku, userContext, tsukisu, bumonNaibuHaiReituAll, bumonNaibuhaireitu(pageNo - 1)(0), exCount, bumonInfoData, chohyoOrderExDataForSoneki, bumonGokeiZandakaDataDs)
                             meisaiNewRow.Kingaku1 = exData(0)
                             hairituGokei = meisaiNewRow.Kingaku1
                             hairituKyoutsuu = CType(exData(1), Decimal)
@@ -909,7 +909,7 @@ Public Class ZaiBmHaifugakuOutputCreateLogic
                             gyouKbn = CInt(exData(2))
                             bumonFrom = CInt(exData(3))
                         Case 2
-                            exData = GetHaifugaku(tanni, kessanShiwake, shutsuKingaku, userContext, tsukisu, bumonNaibuHaiReituAll, bumonNaibuhaireitu(sevntCount - 1)(1), exCount, bumonInfoData, chohyoOrderExDataForSoneki, bumonGokeiZandakaDataDs)
+                            exData = GetHaifugaku(tanni, kessanShiwake, shutsuKingaku, userContext, tsukisu, bumonNaibuHaiReituAll, bumonNaibuhaireitu(pageNo - 1)(1), exCount, bumonInfoData, chohyoOrderExDataForSoneki, bumonGokeiZandakaDataDs)
                             meisaiNewRow.Kingaku2 = exData(0)
                             hairituGokei += meisaiNewRow.Kingaku2
                             hairituKyoutsuu = CType(exData(1), Decimal)
@@ -920,7 +920,7 @@ Public Class ZaiBmHaifugakuOutputCreateLogic
                                 meisaiNewRow.Haifuritsu2 = Math.RoundDown((meisaiNewRow.Kingaku2 / hairituKyoutsuu) * 100, 2)
                             End If
                         Case 3
-                            exData = GetHaifugaku(tanni, kessanShiwake, shutsuKingaku, userContext, tsukisu, bumonNaibuHaiReituAll, bumonNaibuhaireitu(sevntCount - 1)(2), exCount, bumonInfoData, chohyoOrderExDataForSoneki, bumonGokeiZandakaDataDs)
+                            exData = GetHaifugaku(tanni, kessanShiwake, shutsuKingaku, userContext, tsukisu, bumonNaibuHaiReituAll, bumonNaibuhaireitu(pageNo - 1)(2), exCount, bumonInfoData, chohyoOrderExDataForSoneki, bumonGokeiZandakaDataDs)
                             meisaiNewRow.Kingaku3 = exData(0)
                             hairituGokei += meisaiNewRow.Kingaku3
                             hairituKyoutsuu = CType(exData(1), Decimal)
@@ -931,7 +931,7 @@ Public Class ZaiBmHaifugakuOutputCreateLogic
                                 meisaiNewRow.Haifuritsu3 = Math.RoundDown((meisaiNewRow.Kingaku3 / hairituKyoutsuu) * 100, 2)
                             End If
                         Case 4
-                            exData = GetHaifugaku(tanni, kessanShiwake, shutsuKingaku, userContext, tsukisu, bumonNaibuHaiReituAll, bumonNaibuhaireitu(sevntCount - 1)(3), exCount, bumonInfoData, chohyoOrderExDataForSoneki, bumonGokeiZandakaDataDs)
+                            exData = GetHaifugaku(tanni, kessanShiwake, shutsuKingaku, userContext, tsukisu, bumonNaibuHaiReituAll, bumonNaibuhaireitu(pageNo - 1)(3), exCount, bumonInfoData, chohyoOrderExDataForSoneki, bumonGokeiZandakaDataDs)
                             meisaiNewRow.Kingaku4 = exData(0)
                             hairituGokei += meisaiNewRow.Kingaku4
                             hairituKyoutsuu = CType(exData(1), Decimal)
@@ -942,7 +942,7 @@ Public Class ZaiBmHaifugakuOutputCreateLogic
                                 meisaiNewRow.Haifuritsu4 = Math.RoundDown((meisaiNewRow.Kingaku4 / hairituKyoutsuu) * 100, 2)
                             End If
                         Case 5
-                            exData = GetHaifugaku(tanni, kessanShiwake, shutsuKingaku, userContext, tsukisu, bumonNaibuHaiReituAll, bumonNaibuhaireitu(sevntCount - 1)(4), exCount, bumonInfoData, chohyoOrderExDataForSoneki, bumonGokeiZandakaDataDs)
+                            exData = GetHaifugaku(tanni, kessanShiwake, shutsuKingaku, userContext, tsukisu, bumonNaibuHaiReituAll, bumonNaibuhaireitu(pageNo - 1)(4), exCount, bumonInfoData, chohyoOrderExDataForSoneki, bumonGokeiZandakaDataDs)
                             meisaiNewRow.Kingaku5 = exData(0)
                             hairituGokei += meisaiNewRow.Kingaku5
                             hairituKyoutsuu = CType(exData(1), Decimal)
@@ -953,7 +953,7 @@ Public Class ZaiBmHaifugakuOutputCreateLogic
                                 meisaiNewRow.Haifuritsu5 = Math.RoundDown((meisaiNewRow.Kingaku5 / hairituKyoutsuu) * 100, 2)
                             End If
                         Case 0
-                            exData = GetHaifugaku(tanni, kessanShiwake, shutsuKingaku, userContext, tsukisu, bumonNaibuHaiReituAll, bumonNaibuhaireitu(sevntCount - 1)(5), exCount, bumonInfoData, chohyoOrderExDataForSoneki, bumonGokeiZandakaDataDs)
+                            exData = GetHaifugaku(tanni, kessanShiwake, shutsuKingaku, userContext, tsukisu, bumonNaibuHaiReituAll, bumonNaibuhaireitu(pageNo - 1)(5), exCount, bumonInfoData, chohyoOrderExDataForSoneki, bumonGokeiZandakaDataDs)
                             meisaiNewRow.Kingaku6 = exData(0)
 
                             hairituGokei += meisaiNewRow.Kingaku6
@@ -966,17 +966,17 @@ Public Class ZaiBmHaifugakuOutputCreateLogic
                             End If
                     End Select
 
-                Next setan
+                Next columnNo
                 ' minExCount 0 means either that no row had an amount or that the picked row
                 ' is index 0. In the second case exCount is also 0, because minExCount is
                 ' never below exCount. Falling back to exCount therefore picks the same row.
-                thisRensaki = exCount
+                sonekiExCount = exCount
                 If minExCount <> 0 Then
-                    thisRensaki = minExCount
+                    sonekiExCount = minExCount
                 End If
 
                 '行連番設定
-                meisaiNewRow.GyoRenban = chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).GyoRenban
+                meisaiNewRow.GyoRenban = chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).GyoRenban
 
                 '科目コード設定
                 If gyouKbn <> 0 Then
@@ -984,57 +984,57 @@ Public Class ZaiBmHaifugakuOutputCreateLogic
                     ' codes, CodeOutputKbn 0 prints **** and 1 prints a single code. With one
                     ' code, the picked row's code is printed. Merged lines that are not
                     ' account lines print the picked row's code.
-                    If chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).GyoKbn.Equals("0") Then
-                        If chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).CodeOutputKbn.Equals("0") AndAlso hasFukusuGyou Then
+                    If chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).GyoKbn.Equals("0") Then
+                        If chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).CodeOutputKbn.Equals("0") AndAlso hasFukusuGyou Then
                             meisaiNewRow.KamokuCode = "****"
-                        ElseIf chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).CodeOutputKbn.Equals("1") AndAlso hasFukusuGyou Then
+                        ElseIf chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).CodeOutputKbn.Equals("1") AndAlso hasFukusuGyou Then
                             meisaiNewRow.KamokuCode = chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(minExCount).KamokuCodeChar.ToString
                         ElseIf Not hasFukusuGyou Then
-                            meisaiNewRow.KamokuCode = chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).KamokuCode.ToString
+                            meisaiNewRow.KamokuCode = chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).KamokuCode.ToString
                         End If
                     Else
-                        meisaiNewRow.KamokuCode = chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).KamokuCode.ToString
+                        meisaiNewRow.KamokuCode = chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).KamokuCode.ToString
                     End If
                 Else
                     ' On a single-row line, an account line shows its own code and a total
                     ' line (GyoKbn 2) shows none. Other GyoKbn values leave KamokuCode unset.
                     If chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(exCount).GyoKbn.Equals("0") Then
-                        meisaiNewRow.KamokuCode = chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).KamokuCode.ToString
-                    ElseIf chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).GyoKbn.Equals("2") Then
+                        meisaiNewRow.KamokuCode = chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).KamokuCode.ToString
+                    ElseIf chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).GyoKbn.Equals("2") Then
                         meisaiNewRow.KamokuCode = ""
                     End If
                 End If
 
 
                 '科目名設定
-                If chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).NameKbn.Equals("0") Then
-                    If chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).GyoKbn.Equals("0") Then
+                If chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).NameKbn.Equals("0") Then
+                    If chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).GyoKbn.Equals("0") Then
                         ' Half-width and full-width spaces are stripped from master names. A
                         ' name taken from ShiteiHyojiNameH (NameKbn 1) is used as stored.
-                        gohiKamokuName = chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).KamokuHyojiName.Replace(Chr(32), "")
-                        gohiKamokuName = gohiKamokuName.Replace(ChrW(12288), "")
-                        meisaiNewRow.KamokuName = gohiKamokuName
+                        kamokuName = chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).KamokuHyojiName.Replace(Chr(32), "")
+                        kamokuName = kamokuName.Replace(ChrW(12288), "")
+                        meisaiNewRow.KamokuName = kamokuName
                     Else
-                        gohiKamokuName = chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).GokeiHyojiName.Replace(Chr(32), "")
-                        gohiKamokuName = gohiKamokuName.Replace(ChrW(12288), "")
-                        meisaiNewRow.KamokuName = gohiKamokuName
+                        kamokuName = chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).GokeiHyojiName.Replace(Chr(32), "")
+                        kamokuName = kamokuName.Replace(ChrW(12288), "")
+                        meisaiNewRow.KamokuName = kamokuName
                     End If
-                ElseIf chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).NameKbn.Equals("1") Then
-                    meisaiNewRow.KamokuName = chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).ShiteiHyojiNameH
+                ElseIf chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).NameKbn.Equals("1") Then
+                    meisaiNewRow.KamokuName = chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).ShiteiHyojiNameH
                 End If
 
                 '括弧記号出力区分判定
-                If chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).NameKakkoKbn.Equals("0") Then
+                If chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).NameKakkoKbn.Equals("0") Then
                     ' A NameKakkoKbn outside 0 to 3 leaves both bracket fields unset.
                     meisaiNewRow.Kakko1 = ""
                     meisaiNewRow.Kakko2 = ""
-                ElseIf chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).NameKakkoKbn.Equals("1") Then
+                ElseIf chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).NameKakkoKbn.Equals("1") Then
                     meisaiNewRow.Kakko1 = "【"
                     meisaiNewRow.Kakko2 = "】"
-                ElseIf chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).NameKakkoKbn.Equals("2") Then
+                ElseIf chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).NameKakkoKbn.Equals("2") Then
                     meisaiNewRow.Kakko1 = "〔"
                     meisaiNewRow.Kakko2 = "〕"
-                ElseIf chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).NameKakkoKbn.Equals("3") Then
+                ElseIf chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).NameKakkoKbn.Equals("3") Then
                     meisaiNewRow.Kakko1 = "（"
                     meisaiNewRow.Kakko2 = "）"
                 End If
@@ -1042,12 +1042,12 @@ Public Class ZaiBmHaifugakuOutputCreateLogic
                 '配賦基準設定
                 hairituFlg = "0"
 
-                If chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).GyoKbn.Equals("0") Then
+                If chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).GyoKbn.Equals("0") Then
                     Dim haifuKijunRows As ZaiHaifuKijunData.M_ZaiHaifuKijunRow()
                     ' The basis is keyed by the shared-expense department from GetHaifugaku
                     ' and the line's referenced account ID. With no master row the code stays
                     ' 0, shown as 配賦しない. Only account lines (GyoKbn 0) get a basis.
-                    haifuKijunRows = CType(haifuKijunData.M_ZaiHaifuKijun.Select(String.Format("BumonNaibuID = {0} AND KamokuNaibuID = {1}", bumonFrom, chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).InyoKamokuNaibuID)), ZaiHaifuKijunData.M_ZaiHaifuKijunRow())
+                    haifuKijunRows = CType(haifuKijunData.M_ZaiHaifuKijun.Select(String.Format("BumonNaibuID = {0} AND KamokuNaibuID = {1}", bumonFrom, chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).InyoKamokuNaibuID)), ZaiHaifuKijunData.M_ZaiHaifuKijunRow())
                     If haifuKijunRows.Length <> 0 Then
                         hairituFlg = haifuKijunRows(0).HaifuKijunCode
                     End If
@@ -1096,20 +1096,20 @@ Public Class ZaiBmHaifugakuOutputCreateLogic
                 End If
 
                 '＊＊配賦率設定＊＊
-                For setan As Integer = 1 To dekasuu
-                    Select Case setan Mod 6
+                For columnNo As Integer = 1 To bumonCount
+                    Select Case columnNo Mod 6
                         Case 1
                             ' Column 1 is skipped only for the very first department of the
                             ' whole list, the only entry whose position (entry 1) is 0.
-                            If CInt(CType(bumonNaibuhaireitu(sevntCount - 1)(0), ArrayList)(1)) = 0 Then
+                            If CInt(CType(bumonNaibuhaireitu(pageNo - 1)(0), ArrayList)(1)) = 0 Then
                                 Continue For
                             End If
                             ' Stored rates replace computed ones only for account lines with a
                             ' single code and basis 1. The lookup uses the department in
                             ' column 1 of the page as the source and the column's own
                             ' department as the receiver.
-                            If Not hasFukusuGyou AndAlso CInt(hairituFlg) = 1 AndAlso chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).GyoKbn.Equals("0") Then
-                                rows = CType(haifuritsuData.M_ZaiBumonHaifuritsu.Select(String.Format("BumonNaibuID = {0} AND KamokuNaibuID = {1} AND HaihusakiBumonNaibuID = {2}", CInt(CType(bumonNaibuhaireitu(sevntCount - 1)(0), ArrayList)(0)), chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).InyoKamokuNaibuID, CInt(CType(bumonNaibuhaireitu(sevntCount - 1)(0), ArrayList)(0)))), ZaiBumonHaifuritsuData.M_ZaiBumonHaifuritsuRow())
+                            If Not hasFukusuGyou AndAlso CInt(hairituFlg) = 1 AndAlso chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).GyoKbn.Equals("0") Then
+                                rows = CType(haifuritsuData.M_ZaiBumonHaifuritsu.Select(String.Format("BumonNaibuID = {0} AND KamokuNaibuID = {1} AND HaihusakiBumonNaibuID = {2}", CInt(CType(bumonNaibuhaireitu(pageNo - 1)(0), ArrayList)(0)), chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).InyoKamokuNaibuID, CInt(CType(bumonNaibuhaireitu(pageNo - 1)(0), ArrayList)(0)))), ZaiBumonHaifuritsuData.M_ZaiBumonHaifuritsuRow())
                                 If rows.Length() <> 0 Then
                                     ' For example, a stored 0.25 is shown as 25, on the same
                                     ' percent scale as the computed rates above.
@@ -1117,41 +1117,41 @@ Public Class ZaiBmHaifugakuOutputCreateLogic
                                 End If
                             End If
                         Case 2
-                            If hasFukusuGyou OrElse CInt(hairituFlg) <> 1 OrElse Not chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).GyoKbn.Equals("0") Then
+                            If hasFukusuGyou OrElse CInt(hairituFlg) <> 1 OrElse Not chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).GyoKbn.Equals("0") Then
                                 Continue For
                             End If
-                            rows = CType(haifuritsuData.M_ZaiBumonHaifuritsu.Select(String.Format("BumonNaibuID = {0} AND KamokuNaibuID = {1} AND HaihusakiBumonNaibuID = {2}", CInt(CType(bumonNaibuhaireitu(sevntCount - 1)(0), ArrayList)(0)), chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).InyoKamokuNaibuID, CInt(CType(bumonNaibuhaireitu(sevntCount - 1)(1), ArrayList)(0)))), ZaiBumonHaifuritsuData.M_ZaiBumonHaifuritsuRow())
+                            rows = CType(haifuritsuData.M_ZaiBumonHaifuritsu.Select(String.Format("BumonNaibuID = {0} AND KamokuNaibuID = {1} AND HaihusakiBumonNaibuID = {2}", CInt(CType(bumonNaibuhaireitu(pageNo - 1)(0), ArrayList)(0)), chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).InyoKamokuNaibuID, CInt(CType(bumonNaibuhaireitu(pageNo - 1)(1), ArrayList)(0)))), ZaiBumonHaifuritsuData.M_ZaiBumonHaifuritsuRow())
                             If rows.Length() <> 0 Then
                                 meisaiNewRow.Haifuritsu2 = Decimal.Multiply(rows(0).Haifuritsu, 100)
                             End If
                         Case 3
-                            If hasFukusuGyou OrElse CInt(hairituFlg) <> 1 OrElse Not chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).GyoKbn.Equals("0") Then
+                            If hasFukusuGyou OrElse CInt(hairituFlg) <> 1 OrElse Not chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).GyoKbn.Equals("0") Then
                                 Continue For
                             End If
-                            rows = CType(haifuritsuData.M_ZaiBumonHaifuritsu.Select(String.Format("BumonNaibuID = {0} AND KamokuNaibuID = {1} AND HaihusakiBumonNaibuID = {2}", CInt(CType(bumonNaibuhaireitu(sevntCount - 1)(0), ArrayList)(0)), chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).InyoKamokuNaibuID, CInt(CType(bumonNaibuhaireitu(sevntCount - 1)(2), ArrayList)(0)))), ZaiBumonHaifuritsuData.M_ZaiBumonHaifuritsuRow())
+                            rows = CType(haifuritsuData.M_ZaiBumonHaifuritsu.Select(String.Format("BumonNaibuID = {0} AND KamokuNaibuID = {1} AND HaihusakiBumonNaibuID = {2}", CInt(CType(bumonNaibuhaireitu(pageNo - 1)(0), ArrayList)(0)), chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).InyoKamokuNaibuID, CInt(CType(bumonNaibuhaireitu(pageNo - 1)(2), ArrayList)(0)))), ZaiBumonHaifuritsuData.M_ZaiBumonHaifuritsuRow())
                             If rows.Length() <> 0 Then
                                 meisaiNewRow.Haifuritsu3 = Decimal.Multiply(rows(0).Haifuritsu, 100)
                             End If
                         Case 4
-                            If hasFukusuGyou OrElse CInt(hairituFlg) <> 1 OrElse Not chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).GyoKbn.Equals("0") Then
+                            If hasFukusuGyou OrElse CInt(hairituFlg) <> 1 OrElse Not chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).GyoKbn.Equals("0") Then
                                 Continue For
                             End If
-                            rows = CType(haifuritsuData.M_ZaiBumonHaifuritsu.Select(String.Format("BumonNaibuID = {0} AND KamokuNaibuID = {1} AND HaihusakiBumonNaibuID = {2}", CInt(CType(bumonNaibuhaireitu(sevntCount - 1)(0), ArrayList)(0)), chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).InyoKamokuNaibuID, CInt(CType(bumonNaibuhaireitu(sevntCount - 1)(3), ArrayList)(0)))), ZaiBumonHaifuritsuData.M_ZaiBumonHaifuritsuRow())
+                            rows = CType(haifuritsuData.M_ZaiBumonHaifuritsu.Select(String.Format("BumonNaibuID = {0} AND KamokuNaibuID = {1} AND HaihusakiBumonNaibuID = {2}", CInt(CType(bumonNaibuhaireitu(pageNo - 1)(0), ArrayList)(0)), chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).InyoKamokuNaibuID, CInt(CType(bumonNaibuhaireitu(pageNo - 1)(3), ArrayList)(0)))), ZaiBumonHaifuritsuData.M_ZaiBumonHaifuritsuRow())
                             If rows.Length() <> 0 Then
                                 meisaiNewRow.Haifuritsu4 = Decimal.Multiply(rows(0).Haifuritsu, 100)
                             End If
                         Case 5
-                            If hasFukusuGyou OrElse CInt(hairituFlg) <> 1 OrElse Not chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).GyoKbn.Equals("0") Then
+                            If hasFukusuGyou OrElse CInt(hairituFlg) <> 1 OrElse Not chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).GyoKbn.Equals("0") Then
                                 Continue For
                             End If
-                            rows = CType(haifuritsuData.M_ZaiBumonHaifuritsu.Select(String.Format("BumonNaibuID = {0} AND KamokuNaibuID = {1} AND HaihusakiBumonNaibuID = {2}", CInt(CType(bumonNaibuhaireitu(sevntCount - 1)(0), ArrayList)(0)), chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).InyoKamokuNaibuID, CInt(CType(bumonNaibuhaireitu(sevntCount - 1)(4), ArrayList)(0)))), ZaiBumonHaifuritsuData.M_ZaiBumonHaifuritsuRow())
+                            rows = CType(haifuritsuData.M_ZaiBumonHaifuritsu.Select(String.Format("BumonNaibuID = {0} AND KamokuNaibuID = {1} AND HaihusakiBumonNaibuID = {2}", CInt(CType(bumonNaibuhaireitu(pageNo - 1)(0), ArrayList)(0)), chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).InyoKamokuNaibuID, CInt(CType(bumonNaibuhaireitu(pageNo - 1)(4), ArrayList)(0)))), ZaiBumonHaifuritsuData.M_ZaiBumonHaifuritsuRow())
                             If rows.Length() <> 0 Then
                                 meisaiNewRow.Haifuritsu5 = Decimal.Multiply(rows(0).Haifuritsu, 100)
                             End If
                         Case 0
 
-                            If Not hasFukusuGyou AndAlso CInt(hairituFlg) = 1 AndAlso chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).GyoKbn.Equals("0") Then
-                                rows = CType(haifuritsuData.M_ZaiBumonHaifuritsu.Select(String.Format("BumonNaibuID = {0} AND KamokuNaibuID = {1} AND HaihusakiBumonNaibuID = {2}", CInt(CType(bumonNaibuhaireitu(sevntCount - 1)(0), ArrayList)(0)), chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(thisRensaki).InyoKamokuNaibuID, CInt(CType(bumonNaibuhaireitu(sevntCount - 1)(5), ArrayList)(0)))), ZaiBumonHaifuritsuData.M_ZaiBumonHaifuritsuRow())
+                            If Not hasFukusuGyou AndAlso CInt(hairituFlg) = 1 AndAlso chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).GyoKbn.Equals("0") Then
+                                rows = CType(haifuritsuData.M_ZaiBumonHaifuritsu.Select(String.Format("BumonNaibuID = {0} AND KamokuNaibuID = {1} AND HaihusakiBumonNaibuID = {2}", CInt(CType(bumonNaibuhaireitu(pageNo - 1)(0), ArrayList)(0)), chohyoOrderExDataForSoneki.V_ZaiChohyoOrderEx(sonekiExCount).InyoKamokuNaibuID, CInt(CType(bumonNaibuhaireitu(pageNo - 1)(5), ArrayList)(0)))), ZaiBumonHaifuritsuData.M_ZaiBumonHaifuritsuRow())
                                 If rows.Length() <> 0 Then
                                     meisaiNewRow.Haifuritsu6 = Decimal.Multiply(rows(0).Haifuritsu, 100)
                                 End If
@@ -1169,20 +1169,20 @@ Public Class ZaiBmHaifugakuOutputCreateLogic
                 minKamokuCodeChar = String.Empty
                 hairutsuGaku = 0
                 meisaiNewRow = meisaiData.C_ZaiBumonHaifugakuOutputMeisai.NewC_ZaiBumonHaifugakuOutputMeisaiRow
-                dekasuu = bumonNaibuhaireitu(sevntCount - 1).Count
+                bumonCount = bumonNaibuhaireitu(pageNo - 1).Count
 
 
                 ' The manufacturing-cost part repeats the income-statement logic over
                 ' chohyoOrderExDataForSeizou with TitleKbn 2, so it shares the page numbering
                 ' of its header row.
-                For setan As Integer = 1 To dekasuu
-                    Select Case setan Mod 6
+                For columnNo As Integer = 1 To bumonCount
+                    Select Case columnNo Mod 6
                         Case 1
                             meisaiNewRow.Tsukisu = tsukisu
-                            meisaiNewRow.Renban = sevntCount
+                            meisaiNewRow.Renban = pageNo
                             meisaiNewRow.TitleKbn = 2
                             bumonHaiReituSyuukei = GetHaifugaku(tanni, kessanShiwake, shutsuKingaku, userContext, tsukisu, _
-                                                                bumonNaibuHaiReituAll, bumonNaibuhaireitu(sevntCount - 1)(0), _
+                                                                bumonNaibuHaiReituAll, bumonNaibuhaireitu(pageNo - 1)(0), _
                                                                 exCount, bumonInfoData, chohyoOrderExDataForSeizou, _
                                                                 bumonGokeiZandakaDataDs)
                             meisaiNewRow.Kingaku1 = bumonHaiReituSyuukei(0)
@@ -1199,7 +1199,7 @@ Public Class ZaiBmHaifugakuOutputCreateLogic
 
                         Case 2
                             bumonHaiReituSyuukei = GetHaifugaku(tanni, kessanShiwake, shutsuKingaku, userContext, tsukisu, _
-                                                                bumonNaibuHaiReituAll, bumonNaibuhaireitu(sevntCount - 1)(1), _
+                                                                bumonNaibuHaiReituAll, bumonNaibuhaireitu(pageNo - 1)(1), _
                                                                 exCount, bumonInfoData, chohyoOrderExDataForSeizou, _
                                                                 bumonGokeiZandakaDataDs)
                             meisaiNewRow.Kingaku2 = bumonHaiReituSyuukei(0)
@@ -1213,7 +1213,7 @@ Public Class ZaiBmHaifugakuOutputCreateLogic
                             End If
                         Case 3
                             bumonHaiReituSyuukei = GetHaifugaku(tanni, kessanShiwake, shutsuKingaku, userContext, tsukisu, _
-                                                                bumonNaibuHaiReituAll, bumonNaibuhaireitu(sevntCount - 1)(2), _
+                                                                bumonNaibuHaiReituAll, bumonNaibuhaireitu(pageNo - 1)(2), _
                                                                 exCount, bumonInfoData, chohyoOrderExDataForSeizou, _
                                                                 bumonGokeiZandakaDataDs)
                             meisaiNewRow.Kingaku3 = bumonHaiReituSyuukei(0)
@@ -1227,7 +1227,7 @@ Public Class ZaiBmHaifugakuOutputCreateLogic
                             End If
                         Case 4
                             bumonHaiReituSyuukei = GetHaifugaku(tanni, kessanShiwake, shutsuKingaku, userContext, tsukisu, _
-                                                                bumonNaibuHaiReituAll, bumonNaibuhaireitu(sevntCount - 1)(3), _
+                                                                bumonNaibuHaiReituAll, bumonNaibuhaireitu(pageNo - 1)(3), _
                                                                 exCount, bumonInfoData, chohyoOrderExDataForSeizou, _
                                                                 bumonGokeiZandakaDataDs)
                             meisaiNewRow.Kingaku4 = bumonHaiReituSyuukei(0)
@@ -1241,7 +1241,7 @@ Public Class ZaiBmHaifugakuOutputCreateLogic
                             End If
                         Case 5
                             bumonHaiReituSyuukei = GetHaifugaku(tanni, kessanShiwake, shutsuKingaku, userContext, tsukisu, _
-                                                                bumonNaibuHaiReituAll, bumonNaibuhaireitu(sevntCount - 1)(4), _
+                                                                bumonNaibuHaiReituAll, bumonNaibuhaireitu(pageNo - 1)(4), _
                                                                 exCount, bumonInfoData, chohyoOrderExDataForSeizou, _
                                                                 bumonGokeiZandakaDataDs)
                             meisaiNewRow.Kingaku5 = bumonHaiReituSyuukei(0)
@@ -1255,7 +1255,7 @@ Public Class ZaiBmHaifugakuOutputCreateLogic
                             End If
                         Case 0
                             bumonHaiReituSyuukei = GetHaifugaku(tanni, kessanShiwake, shutsuKingaku, userContext, tsukisu, _
-                                                                bumonNaibuHaiReituAll, bumonNaibuhaireitu(sevntCount - 1)(5), _
+                                                                bumonNaibuHaiReituAll, bumonNaibuhaireitu(pageNo - 1)(5), _
                                                                 exCount, bumonInfoData, chohyoOrderExDataForSeizou, _
                                                                 bumonGokeiZandakaDataDs)
                             meisaiNewRow.Kingaku6 = bumonHaiReituSyuukei(0)
@@ -1269,63 +1269,63 @@ Public Class ZaiBmHaifugakuOutputCreateLogic
                             End If
                     End Select
 
-                Next setan
-                ' This picks the row the same way as thisRensaki in the income-statement part.
-                thisShift = exCount
+                Next columnNo
+                ' This picks the row the same way as sonekiExCount in the income-statement part.
+                seizouExCount = exCount
                 If minExCount <> 0 Then
-                    thisShift = minExCount
+                    seizouExCount = minExCount
                 End If
 
                 '行連番設定 
-                meisaiNewRow.GyoRenban = chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).GyoRenban
+                meisaiNewRow.GyoRenban = chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).GyoRenban
 
                 '科目コード設定
                 If gyouKbn <> 0 Then
-                    If chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).GyoKbn.Equals("0") Then
-                        If chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).CodeOutputKbn.Equals("0") AndAlso hasFukusuGyou Then
+                    If chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).GyoKbn.Equals("0") Then
+                        If chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).CodeOutputKbn.Equals("0") AndAlso hasFukusuGyou Then
                             meisaiNewRow.KamokuCode = "****"
-                        ElseIf chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).CodeOutputKbn.Equals("1") AndAlso hasFukusuGyou Then
+                        ElseIf chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).CodeOutputKbn.Equals("1") AndAlso hasFukusuGyou Then
                             meisaiNewRow.KamokuCode = chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(minExCount).KamokuCode.ToString
                         ElseIf Not hasFukusuGyou Then
-                            meisaiNewRow.KamokuCode = chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).KamokuCode.ToString
+                            meisaiNewRow.KamokuCode = chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).KamokuCode.ToString
                         End If
                     Else
-                        meisaiNewRow.KamokuCode = chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).KamokuCode.ToString
+                        meisaiNewRow.KamokuCode = chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).KamokuCode.ToString
                     End If
                 Else
-                    If chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).GyoKbn.Equals("0") Then
-                        meisaiNewRow.KamokuCode = chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).KamokuCode.ToString
-                    ElseIf chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).GyoKbn.Equals("2") Then
+                    If chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).GyoKbn.Equals("0") Then
+                        meisaiNewRow.KamokuCode = chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).KamokuCode.ToString
+                    ElseIf chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).GyoKbn.Equals("2") Then
                         meisaiNewRow.KamokuCode = ""
                     End If
                 End If
 
                 '科目名設定
-                If chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).NameKbn.Equals("0") Then
-                    If chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).GyoKbn.Equals("0") Then
-                        kamokmei = chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).KamokuHyojiName.Replace(Chr(32), "")
+                If chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).NameKbn.Equals("0") Then
+                    If chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).GyoKbn.Equals("0") Then
+                        kamokmei = chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).KamokuHyojiName.Replace(Chr(32), "")
                         kamokmei = kamokmei.Replace(ChrW(12288), "")
                         meisaiNewRow.KamokuName = kamokmei
                     Else
-                        kamokmei = chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).GokeiHyojiName.Replace(Chr(32), "")
+                        kamokmei = chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).GokeiHyojiName.Replace(Chr(32), "")
                         kamokmei = kamokmei.Replace(ChrW(12288), "")
                         meisaiNewRow.KamokuName = kamokmei
                     End If
-                ElseIf chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).NameKbn.Equals("1") Then
-                    meisaiNewRow.KamokuName = chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).ShiteiHyojiNameH
+                ElseIf chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).NameKbn.Equals("1") Then
+                    meisaiNewRow.KamokuName = chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).ShiteiHyojiNameH
                 End If
 
                 '括弧記号設定
-                If chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).NameKakkoKbn.Equals("0") Then
+                If chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).NameKakkoKbn.Equals("0") Then
                     meisaiNewRow.Kakko1 = ""
                     meisaiNewRow.Kakko2 = ""
-                ElseIf chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).NameKakkoKbn.Equals("1") Then
+                ElseIf chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).NameKakkoKbn.Equals("1") Then
                     meisaiNewRow.Kakko1 = "【"
                     meisaiNewRow.Kakko2 = "】"
-                ElseIf chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).NameKakkoKbn.Equals("2") Then
+                ElseIf chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).NameKakkoKbn.Equals("2") Then
                     meisaiNewRow.Kakko1 = "〔"
                     meisaiNewRow.Kakko2 = "〕"
-                ElseIf chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).NameKakkoKbn.Equals("3") Then
+                ElseIf chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).NameKakkoKbn.Equals("3") Then
                     meisaiNewRow.Kakko1 = "（"
                     meisaiNewRow.Kakko2 = "）"
                 End If
@@ -1333,11 +1333,11 @@ Public Class ZaiBmHaifugakuOutputCreateLogic
                 '配賦基準設定
                 hairituFlg = "0"
 
-                If chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).GyoKbn.Equals("0") Then
+                If chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).GyoKbn.Equals("0") Then
                     Dim haifuKijunRows As ZaiHaifuKijunData.M_ZaiHaifuKijunRow()
                     haifuKijunRows = CType(haifuKijunData.M_ZaiHaifuKijun.Select( _
                         String.Format("BumonNaibuID = {0} AND KamokuNaibuID = {1}", _
-                                      bumonFrom, chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).InyoKamokuNaibuID)), ZaiHaifuKijunData.M_ZaiHaifuKijunRow())
+                                      bumonFrom, chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).InyoKamokuNaibuID)), ZaiHaifuKijunData.M_ZaiHaifuKijunRow())
                     If haifuKijunRows.Length <> 0 Then
                         hairituFlg = haifuKijunRows(0).HaifuKijunCode
                     End If
@@ -1364,8 +1364,8 @@ Public Class ZaiBmHaifugakuOutputCreateLogic
                     End Select
                 End If
 
-                meisaiNewRow.KasenKbn = CInt(chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).KasenKbn)
-                meisaiNewRow.AmikakeKbn = CInt(chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).KasenKbn)
+                meisaiNewRow.KasenKbn = CInt(chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).KasenKbn)
+                meisaiNewRow.AmikakeKbn = CInt(chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).KasenKbn)
                 ' As in the income-statement part, this moves past the other order rows that
                 ' share this GyoRenban.
                 exCount = exCount + gyouKbn
@@ -1377,55 +1377,55 @@ Public Class ZaiBmHaifugakuOutputCreateLogic
                 End If
 
                 '＊＊配賦率設定＊＊
-                For setan As Integer = 1 To dekasuu
+                For columnNo As Integer = 1 To bumonCount
                     ' This is the same stored-rate override as in the income-statement part,
                     ' keyed by the manufacturing line's account.
-                    Select Case setan Mod 6
+                    Select Case columnNo Mod 6
                         Case 1
-                            If CInt(CType(bumonNaibuhaireitu(sevntCount - 1)(0), ArrayList)(1)) = 0 Then
+                            If CInt(CType(bumonNaibuhaireitu(pageNo - 1)(0), ArrayList)(1)) = 0 Then
                                 Continue For
                             End If
-                            If Not hasFukusuGyou AndAlso CInt(hairituFlg) = 1 AndAlso chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).GyoKbn.Equals("0") Then
-                                rows = CType(haifuritsuData.M_ZaiBumonHaifuritsu.Select(String.Format("BumonNaibuID = {0} AND KamokuNaibuID = {1} AND HaihusakiBumonNaibuID = {2}", CInt(CType(bumonNaibuhaireitu(sevntCount - 1)(0), ArrayList)(0)), chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).InyoKamokuNaibuID, CInt(CType(bumonNaibuhaireitu(sevntCount - 1)(0), ArrayList)(0)))), ZaiBumonHaifuritsuData.M_ZaiBumonHaifuritsuRow())
+                            If Not hasFukusuGyou AndAlso CInt(hairituFlg) = 1 AndAlso chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).GyoKbn.Equals("0") Then
+                                rows = CType(haifuritsuData.M_ZaiBumonHaifuritsu.Select(String.Format("BumonNaibuID = {0} AND KamokuNaibuID = {1} AND HaihusakiBumonNaibuID = {2}", CInt(CType(bumonNaibuhaireitu(pageNo - 1)(0), ArrayList)(0)), chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).InyoKamokuNaibuID, CInt(CType(bumonNaibuhaireitu(pageNo - 1)(0), ArrayList)(0)))), ZaiBumonHaifuritsuData.M_ZaiBumonHaifuritsuRow())
                                 If rows.Length() <> 0 Then
                                     meisaiNewRow.Haifuritsu1 = Decimal.Multiply(rows(0).Haifuritsu, 100)
                                 End If
                             End If
                         Case 2
-                            If hasFukusuGyou OrElse CInt(hairituFlg) <> 1 OrElse Not chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).GyoKbn.Equals("0") Then
+                            If hasFukusuGyou OrElse CInt(hairituFlg) <> 1 OrElse Not chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).GyoKbn.Equals("0") Then
                                 Continue For
                             End If
-                            rows = CType(haifuritsuData.M_ZaiBumonHaifuritsu.Select(String.Format("BumonNaibuID = {0} AND KamokuNaibuID = {1} AND HaihusakiBumonNaibuID = {2}", CInt(CType(bumonNaibuhaireitu(sevntCount - 1)(0), ArrayList)(0)), chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).InyoKamokuNaibuID, CInt(CType(bumonNaibuhaireitu(sevntCount - 1)(1), ArrayList)(0)))), ZaiBumonHaifuritsuData.M_ZaiBumonHaifuritsuRow())
+                            rows = CType(haifuritsuData.M_ZaiBumonHaifuritsu.Select(String.Format("BumonNaibuID = {0} AND KamokuNaibuID = {1} AND HaihusakiBumonNaibuID = {2}", CInt(CType(bumonNaibuhaireitu(pageNo - 1)(0), ArrayList)(0)), chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).InyoKamokuNaibuID, CInt(CType(bumonNaibuhaireitu(pageNo - 1)(1), ArrayList)(0)))), ZaiBumonHaifuritsuData.M_ZaiBumonHaifuritsuRow())
                             If rows.Length() <> 0 Then
                                 meisaiNewRow.Haifuritsu2 = Decimal.Multiply(rows(0).Haifuritsu, 100)
                             End If
                         Case 3
-                            If hasFukusuGyou OrElse CInt(hairituFlg) <> 1 OrElse Not chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).GyoKbn.Equals("0") Then
+                            If hasFukusuGyou OrElse CInt(hairituFlg) <> 1 OrElse Not chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).GyoKbn.Equals("0") Then
                                 Continue For
                             End If
-                            rows = CType(haifuritsuData.M_ZaiBumonHaifuritsu.Select(String.Format("BumonNaibuID = {0} AND KamokuNaibuID = {1} AND HaihusakiBumonNaibuID = {2}", CInt(CType(bumonNaibuhaireitu(sevntCount - 1)(0), ArrayList)(0)), chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).InyoKamokuNaibuID, CInt(CType(bumonNaibuhaireitu(sevntCount - 1)(2), ArrayList)(0)))), ZaiBumonHaifuritsuData.M_ZaiBumonHaifuritsuRow())
+                            rows = CType(haifuritsuData.M_ZaiBumonHaifuritsu.Select(String.Format("BumonNaibuID = {0} AND KamokuNaibuID = {1} AND HaihusakiBumonNaibuID = {2}", CInt(CType(bumonNaibuhaireitu(pageNo - 1)(0), ArrayList)(0)), chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).InyoKamokuNaibuID, CInt(CType(bumonNaibuhaireitu(pageNo - 1)(2), ArrayList)(0)))), ZaiBumonHaifuritsuData.M_ZaiBumonHaifuritsuRow())
                             If rows.Length() <> 0 Then
                                 meisaiNewRow.Haifuritsu3 = Decimal.Multiply(rows(0).Haifuritsu, 100)
                             End If
                         Case 4
-                            If hasFukusuGyou OrElse CInt(hairituFlg) <> 1 OrElse Not chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).GyoKbn.Equals("0") Then
+                            If hasFukusuGyou OrElse CInt(hairituFlg) <> 1 OrElse Not chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).GyoKbn.Equals("0") Then
                                 Continue For
                             End If
-                            rows = CType(haifuritsuData.M_ZaiBumonHaifuritsu.Select(String.Format("BumonNaibuID = {0} AND KamokuNaibuID = {1} AND HaihusakiBumonNaibuID = {2}", CInt(CType(bumonNaibuhaireitu(sevntCount - 1)(0), ArrayList)(0)), chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).InyoKamokuNaibuID, CInt(CType(bumonNaibuhaireitu(sevntCount - 1)(3), ArrayList)(0)))), ZaiBumonHaifuritsuData.M_ZaiBumonHaifuritsuRow())
+                            rows = CType(haifuritsuData.M_ZaiBumonHaifuritsu.Select(String.Format("BumonNaibuID = {0} AND KamokuNaibuID = {1} AND HaihusakiBumonNaibuID = {2}", CInt(CType(bumonNaibuhaireitu(pageNo - 1)(0), ArrayList)(0)), chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).InyoKamokuNaibuID, CInt(CType(bumonNaibuhaireitu(pageNo - 1)(3), ArrayList)(0)))), ZaiBumonHaifuritsuData.M_ZaiBumonHaifuritsuRow())
                             If rows.Length() <> 0 Then
                                 meisaiNewRow.Haifuritsu4 = Decimal.Multiply(rows(0).Haifuritsu, 100)
                             End If
                         Case 5
-                            If hasFukusuGyou OrElse CInt(hairituFlg) <> 1 OrElse Not chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).GyoKbn.Equals("0") Then
+                            If hasFukusuGyou OrElse CInt(hairituFlg) <> 1 OrElse Not chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).GyoKbn.Equals("0") Then
                                 Continue For
                             End If
-                            rows = CType(haifuritsuData.M_ZaiBumonHaifuritsu.Select(String.Format("BumonNaibuID = {0} AND KamokuNaibuID = {1} AND HaihusakiBumonNaibuID = {2}", CInt(CType(bumonNaibuhaireitu(sevntCount - 1)(0), ArrayList)(0)), chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).InyoKamokuNaibuID, CInt(CType(bumonNaibuhaireitu(sevntCount - 1)(4), ArrayList)(0)))), ZaiBumonHaifuritsuData.M_ZaiBumonHaifuritsuRow())
+                            rows = CType(haifuritsuData.M_ZaiBumonHaifuritsu.Select(String.Format("BumonNaibuID = {0} AND KamokuNaibuID = {1} AND HaihusakiBumonNaibuID = {2}", CInt(CType(bumonNaibuhaireitu(pageNo - 1)(0), ArrayList)(0)), chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).InyoKamokuNaibuID, CInt(CType(bumonNaibuhaireitu(pageNo - 1)(4), ArrayList)(0)))), ZaiBumonHaifuritsuData.M_ZaiBumonHaifuritsuRow())
                             If rows.Length() <> 0 Then
                                 meisaiNewRow.Haifuritsu5 = Decimal.Multiply(rows(0).Haifuritsu, 100)
                             End If
                         Case 0
-                            If Not hasFukusuGyou AndAlso CInt(hairituFlg) = 1 AndAlso chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).GyoKbn.Equals("0") Then
-                                rows = CType(haifuritsuData.M_ZaiBumonHaifuritsu.Select(String.Format("BumonNaibuID = {0} AND KamokuNaibuID = {1} AND HaihusakiBumonNaibuID = {2}", CInt(CType(bumonNaibuhaireitu(sevntCount - 1)(0), ArrayList)(0)), chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(thisShift).InyoKamokuNaibuID, CInt(CType(bumonNaibuhaireitu(sevntCount - 1)(5), ArrayList)(0)))), ZaiBumonHaifuritsuData.M_ZaiBumonHaifuritsuRow())
+                            If Not hasFukusuGyou AndAlso CInt(hairituFlg) = 1 AndAlso chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).GyoKbn.Equals("0") Then
+                                rows = CType(haifuritsuData.M_ZaiBumonHaifuritsu.Select(String.Format("BumonNaibuID = {0} AND KamokuNaibuID = {1} AND HaihusakiBumonNaibuID = {2}", CInt(CType(bumonNaibuhaireitu(pageNo - 1)(0), ArrayList)(0)), chohyoOrderExDataForSeizou.V_ZaiChohyoOrderEx(seizouExCount).InyoKamokuNaibuID, CInt(CType(bumonNaibuhaireitu(pageNo - 1)(5), ArrayList)(0)))), ZaiBumonHaifuritsuData.M_ZaiBumonHaifuritsuRow())
                                 If rows.Length() <> 0 Then
                                     meisaiNewRow.Haifuritsu6 = Decimal.Multiply(rows(0).Haifuritsu, 100)
                                 End If
@@ -1581,7 +1581,7 @@ ByVal bumonKanjoGokeiZandakaData() As CZaiBumonGokeiZandakaData) As ArrayList
         Dim gyou As Decimal = 0
         Dim haiKbn As String = Nothing
         Dim zanNaibuId As String = Nothing
-        Dim bumonzumts As Boolean = False
+        Dim isBumonFound As Boolean = False
 
         '対象行のFromToRangeDsデータを取得
         chohyoOrderExDataRow = CType(chohyoOrderExData.V_ZaiChohyoOrderEx. _
@@ -1614,21 +1614,21 @@ ByVal bumonKanjoGokeiZandakaData() As CZaiBumonGokeiZandakaData) As ArrayList
                     haiKbn = CStr(bumonCodeIdHairei(3))
                     kyoutsuhiCodeIdHairei = CType(bumonNaibuHairei(0), ArrayList)
                     zanNaibuId = CStr(kyoutsuhiCodeIdHairei(0))
-                    bumonzumts = True
+                    isBumonFound = True
                     Exit For
                 End If
             Next
-            If bumonzumts Then
+            If isBumonFound Then
                 Exit For
             End If
         Next
 
-        Dim haifukashou As String = "0"
+        Dim kamokuKbn As String = "0"
         ' Total lines (GyoKbn 2) are looked up among KamokuKbn 1 rows. All other lines use the
         ' account rows that GetBumonGokeiZandakaData marked KamokuKbn 0. The choice follows
         ' row exCount only and applies to every row of the line.
         If chohyoOrderExData.V_ZaiChohyoOrderEx(exCount).GyoKbn.Equals("2") Then
-            haifukashou = "1"
+            kamokuKbn = "1"
         End If
         For gyoucount As Integer = 0 To count - 1
             thisExCount = exCount + gyoucount
@@ -1636,7 +1636,7 @@ ByVal bumonKanjoGokeiZandakaData() As CZaiBumonGokeiZandakaData) As ArrayList
             ' line is found through GokeiNaibuID, which holds the account ID for account rows.
             bumonKanjoGokeiZandakaRow = CType(bumonKanjoGokeiZandakaData(zandakaIndex).C_ZaiBumonGokeiZandaka.Select( _
                 String.Format(" KamokuKbn = {0} AND BumonNaibuID = {1} AND GokeiNaibuID = {2}", _
-                              haifukashou, CInt(bumonNaibuIDArray(0)), chohyoOrderExData.V_ZaiChohyoOrderEx(thisExCount).InyoKamokuNaibuID)), CZaiBumonGokeiZandakaData.C_ZaiBumonGokeiZandakaRow())
+                              kamokuKbn, CInt(bumonNaibuIDArray(0)), chohyoOrderExData.V_ZaiChohyoOrderEx(thisExCount).InyoKamokuNaibuID)), CZaiBumonGokeiZandakaData.C_ZaiBumonGokeiZandakaRow())
             If Not Information.IsNothing(bumonKanjoGokeiZandakaRow) AndAlso 0 < bumonKanjoGokeiZandakaRow.Length Then
 
                 ' A shared-expense department is measured on its own HasseiGaku and Zandaka
@@ -1747,7 +1747,7 @@ ByVal bumonKanjoGokeiZandakaData() As CZaiBumonGokeiZandakaData) As ArrayList
             ' gets the same value.
             bumonKanjoGokeiZandakaRow = CType(bumonKanjoGokeiZandakaData(zandakaIndex).C_ZaiBumonGokeiZandaka.Select( _
               String.Format(" KamokuKbn = {0} AND BumonNaibuID = {1} AND GokeiNaibuID = {2}", _
-                            haifukashou, zanNaibuId, chohyoOrderExData.V_ZaiChohyoOrderEx(thisExCount).InyoKamokuNaibuID)), CZaiBumonGokeiZandakaData.C_ZaiBumonGokeiZandakaRow())
+                            kamokuKbn, zanNaibuId, chohyoOrderExData.V_ZaiChohyoOrderEx(thisExCount).InyoKamokuNaibuID)), CZaiBumonGokeiZandakaData.C_ZaiBumonGokeiZandakaRow())
             If Not Information.IsNothing(bumonKanjoGokeiZandakaRow) AndAlso 0 < bumonKanjoGokeiZandakaRow.Length Then
 
 
