@@ -1168,22 +1168,22 @@ Public Class ZaiBmRengetsuOutputCreateLogic
                                     ByVal motoRow As CZaiBumonGokeiZandakaData.C_ZaiBumonGokeiZandakaRow,
                                     ByVal chohyoOrderExRow As VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow()) _
                                     As CZaiBumonGokeiZandakaData.C_ZaiBumonGokeiZandakaRow
-        ' katamari is −1 when an account order row (GyoKbn "0") for motoRow's ID has
+        ' sign is −1 when an account order row (GyoKbn "0") for motoRow's ID has
         ' KamokuTotalSeifuKbn "M", and 1 otherwise. The same factor applies to every plain,
-        ' KessanNashi and allocation column. Example: adding 300 with katamari −1 to 1,000
+        ' KessanNashi and allocation column. Example: adding 300 with sign −1 to 1,000
         ' gives 700.
-        Dim katamari As Decimal = 1
+        Dim sign As Decimal = 1
         For i As Integer = 0 To chohyoOrderExRow.Length - 1
             If chohyoOrderExRow(i).GyoKbn.Equals("0") Then
                 If motoRow.GokeiNaibuID = chohyoOrderExRow(i).InyoKamokuNaibuID Then
                     If chohyoOrderExRow(i).GyoKbn.Equals("0") Then
                         If chohyoOrderExRow(i).KamokuTotalSeifuKbn.Equals("M") Then
-                            katamari = -1
+                            sign = -1
                             Exit For
                         End If
                     Else
                         If chohyoOrderExRow(i).GokeiSeifuKbn.Equals("M") Then
-                            katamari = -1
+                            sign = -1
                             Exit For
                         End If
                     End If
@@ -1191,320 +1191,320 @@ Public Class ZaiBmRengetsuOutputCreateLogic
             End If
         Next
 
-        sakiRow.KarikataHasseiGaku1KessanNashi = sakiRow.KarikataHasseiGaku1KessanNashi + (motoRow.KarikataHasseiGaku1KessanNashi * katamari)
+        sakiRow.KarikataHasseiGaku1KessanNashi = sakiRow.KarikataHasseiGaku1KessanNashi + (motoRow.KarikataHasseiGaku1KessanNashi * sign)
 
-        sakiRow.KarikataHasseiGaku2KessanNashi = sakiRow.KarikataHasseiGaku2KessanNashi + (motoRow.KarikataHasseiGaku2KessanNashi * katamari)
+        sakiRow.KarikataHasseiGaku2KessanNashi = sakiRow.KarikataHasseiGaku2KessanNashi + (motoRow.KarikataHasseiGaku2KessanNashi * sign)
 
-        sakiRow.KarikataHasseiGaku3KessanNashi = sakiRow.KarikataHasseiGaku3KessanNashi + (motoRow.KarikataHasseiGaku3KessanNashi * katamari)
+        sakiRow.KarikataHasseiGaku3KessanNashi = sakiRow.KarikataHasseiGaku3KessanNashi + (motoRow.KarikataHasseiGaku3KessanNashi * sign)
 
-        sakiRow.KarikataHasseiGaku4KessanNashi = sakiRow.KarikataHasseiGaku4KessanNashi + (motoRow.KarikataHasseiGaku4KessanNashi * katamari)
+        sakiRow.KarikataHasseiGaku4KessanNashi = sakiRow.KarikataHasseiGaku4KessanNashi + (motoRow.KarikataHasseiGaku4KessanNashi * sign)
 
-        sakiRow.KarikataHasseiGaku5KessanNashi = sakiRow.KarikataHasseiGaku5KessanNashi + (motoRow.KarikataHasseiGaku5KessanNashi * katamari)
+        sakiRow.KarikataHasseiGaku5KessanNashi = sakiRow.KarikataHasseiGaku5KessanNashi + (motoRow.KarikataHasseiGaku5KessanNashi * sign)
 
-        sakiRow.KarikataHasseiGaku6KessanNashi = sakiRow.KarikataHasseiGaku6KessanNashi + (motoRow.KarikataHasseiGaku6KessanNashi * katamari)
+        sakiRow.KarikataHasseiGaku6KessanNashi = sakiRow.KarikataHasseiGaku6KessanNashi + (motoRow.KarikataHasseiGaku6KessanNashi * sign)
 
-        sakiRow.KarikataHasseiGaku7KessanNashi = sakiRow.KarikataHasseiGaku7KessanNashi + (motoRow.KarikataHasseiGaku7KessanNashi * katamari)
+        sakiRow.KarikataHasseiGaku7KessanNashi = sakiRow.KarikataHasseiGaku7KessanNashi + (motoRow.KarikataHasseiGaku7KessanNashi * sign)
 
-        sakiRow.KarikataHasseiGaku8KessanNashi = sakiRow.KarikataHasseiGaku8KessanNashi + (motoRow.KarikataHasseiGaku8KessanNashi * katamari)
+        sakiRow.KarikataHasseiGaku8KessanNashi = sakiRow.KarikataHasseiGaku8KessanNashi + (motoRow.KarikataHasseiGaku8KessanNashi * sign)
 
-        sakiRow.KarikataHasseiGaku9KessanNashi = sakiRow.KarikataHasseiGaku9KessanNashi + (motoRow.KarikataHasseiGaku9KessanNashi * katamari)
+        sakiRow.KarikataHasseiGaku9KessanNashi = sakiRow.KarikataHasseiGaku9KessanNashi + (motoRow.KarikataHasseiGaku9KessanNashi * sign)
 
-        sakiRow.KarikataHasseiGaku10KessanNashi = sakiRow.KarikataHasseiGaku10KessanNashi + (motoRow.KarikataHasseiGaku10KessanNashi * katamari)
+        sakiRow.KarikataHasseiGaku10KessanNashi = sakiRow.KarikataHasseiGaku10KessanNashi + (motoRow.KarikataHasseiGaku10KessanNashi * sign)
 
-        sakiRow.KarikataHasseiGaku11KessanNashi = sakiRow.KarikataHasseiGaku11KessanNashi + (motoRow.KarikataHasseiGaku11KessanNashi * katamari)
+        sakiRow.KarikataHasseiGaku11KessanNashi = sakiRow.KarikataHasseiGaku11KessanNashi + (motoRow.KarikataHasseiGaku11KessanNashi * sign)
 
-        sakiRow.KarikataHasseiGaku12KessanNashi = sakiRow.KarikataHasseiGaku12KessanNashi + (motoRow.KarikataHasseiGaku12KessanNashi * katamari)
+        sakiRow.KarikataHasseiGaku12KessanNashi = sakiRow.KarikataHasseiGaku12KessanNashi + (motoRow.KarikataHasseiGaku12KessanNashi * sign)
 
-        sakiRow.KarikataHasseiGaku13KessanNashi = sakiRow.KarikataHasseiGaku13KessanNashi + (motoRow.KarikataHasseiGaku13KessanNashi * katamari)
+        sakiRow.KarikataHasseiGaku13KessanNashi = sakiRow.KarikataHasseiGaku13KessanNashi + (motoRow.KarikataHasseiGaku13KessanNashi * sign)
 
-        sakiRow.KashikataHasseiGaku1KessanNashi = sakiRow.KashikataHasseiGaku1KessanNashi + (motoRow.KashikataHasseiGaku1KessanNashi * katamari)
+        sakiRow.KashikataHasseiGaku1KessanNashi = sakiRow.KashikataHasseiGaku1KessanNashi + (motoRow.KashikataHasseiGaku1KessanNashi * sign)
 
-        sakiRow.KashikataHasseiGaku2KessanNashi = sakiRow.KashikataHasseiGaku2KessanNashi + (motoRow.KashikataHasseiGaku2KessanNashi * katamari)
+        sakiRow.KashikataHasseiGaku2KessanNashi = sakiRow.KashikataHasseiGaku2KessanNashi + (motoRow.KashikataHasseiGaku2KessanNashi * sign)
 
-        sakiRow.KashikataHasseiGaku3KessanNashi = sakiRow.KashikataHasseiGaku3KessanNashi + (motoRow.KashikataHasseiGaku3KessanNashi * katamari)
+        sakiRow.KashikataHasseiGaku3KessanNashi = sakiRow.KashikataHasseiGaku3KessanNashi + (motoRow.KashikataHasseiGaku3KessanNashi * sign)
 
-        sakiRow.KashikataHasseiGaku4KessanNashi = sakiRow.KashikataHasseiGaku4KessanNashi + (motoRow.KashikataHasseiGaku4KessanNashi * katamari)
+        sakiRow.KashikataHasseiGaku4KessanNashi = sakiRow.KashikataHasseiGaku4KessanNashi + (motoRow.KashikataHasseiGaku4KessanNashi * sign)
 
-        sakiRow.KashikataHasseiGaku5KessanNashi = sakiRow.KashikataHasseiGaku5KessanNashi + (motoRow.KashikataHasseiGaku5KessanNashi * katamari)
+        sakiRow.KashikataHasseiGaku5KessanNashi = sakiRow.KashikataHasseiGaku5KessanNashi + (motoRow.KashikataHasseiGaku5KessanNashi * sign)
 
-        sakiRow.KashikataHasseiGaku6KessanNashi = sakiRow.KashikataHasseiGaku6KessanNashi + (motoRow.KashikataHasseiGaku6KessanNashi * katamari)
+        sakiRow.KashikataHasseiGaku6KessanNashi = sakiRow.KashikataHasseiGaku6KessanNashi + (motoRow.KashikataHasseiGaku6KessanNashi * sign)
 
-        sakiRow.KashikataHasseiGaku7KessanNashi = sakiRow.KashikataHasseiGaku7KessanNashi + (motoRow.KashikataHasseiGaku7KessanNashi * katamari)
+        sakiRow.KashikataHasseiGaku7KessanNashi = sakiRow.KashikataHasseiGaku7KessanNashi + (motoRow.KashikataHasseiGaku7KessanNashi * sign)
 
-        sakiRow.KashikataHasseiGaku8KessanNashi = sakiRow.KashikataHasseiGaku8KessanNashi + (motoRow.KashikataHasseiGaku8KessanNashi * katamari)
+        sakiRow.KashikataHasseiGaku8KessanNashi = sakiRow.KashikataHasseiGaku8KessanNashi + (motoRow.KashikataHasseiGaku8KessanNashi * sign)
 
-        sakiRow.KashikataHasseiGaku9KessanNashi = sakiRow.KashikataHasseiGaku9KessanNashi + (motoRow.KashikataHasseiGaku9KessanNashi * katamari)
+        sakiRow.KashikataHasseiGaku9KessanNashi = sakiRow.KashikataHasseiGaku9KessanNashi + (motoRow.KashikataHasseiGaku9KessanNashi * sign)
 
-        sakiRow.KashikataHasseiGaku10KessanNashi = sakiRow.KashikataHasseiGaku10KessanNashi + (motoRow.KashikataHasseiGaku10KessanNashi * katamari)
+        sakiRow.KashikataHasseiGaku10KessanNashi = sakiRow.KashikataHasseiGaku10KessanNashi + (motoRow.KashikataHasseiGaku10KessanNashi * sign)
 
-        sakiRow.KashikataHasseiGaku11KessanNashi = sakiRow.KashikataHasseiGaku11KessanNashi + (motoRow.KashikataHasseiGaku11KessanNashi * katamari)
+        sakiRow.KashikataHasseiGaku11KessanNashi = sakiRow.KashikataHasseiGaku11KessanNashi + (motoRow.KashikataHasseiGaku11KessanNashi * sign)
 
-        sakiRow.KashikataHasseiGaku12KessanNashi = sakiRow.KashikataHasseiGaku12KessanNashi + (motoRow.KashikataHasseiGaku12KessanNashi * katamari)
+        sakiRow.KashikataHasseiGaku12KessanNashi = sakiRow.KashikataHasseiGaku12KessanNashi + (motoRow.KashikataHasseiGaku12KessanNashi * sign)
 
-        sakiRow.KashikataHasseiGaku13KessanNashi = sakiRow.KashikataHasseiGaku13KessanNashi + (motoRow.KashikataHasseiGaku13KessanNashi * katamari)
+        sakiRow.KashikataHasseiGaku13KessanNashi = sakiRow.KashikataHasseiGaku13KessanNashi + (motoRow.KashikataHasseiGaku13KessanNashi * sign)
 
-        sakiRow.HasseiGaku1KessanNashi = sakiRow.HasseiGaku1KessanNashi + (motoRow.HasseiGaku1KessanNashi * katamari)
+        sakiRow.HasseiGaku1KessanNashi = sakiRow.HasseiGaku1KessanNashi + (motoRow.HasseiGaku1KessanNashi * sign)
 
-        sakiRow.HasseiGaku2KessanNashi = sakiRow.HasseiGaku2KessanNashi + (motoRow.HasseiGaku2KessanNashi * katamari)
+        sakiRow.HasseiGaku2KessanNashi = sakiRow.HasseiGaku2KessanNashi + (motoRow.HasseiGaku2KessanNashi * sign)
 
-        sakiRow.HasseiGaku3KessanNashi = sakiRow.HasseiGaku3KessanNashi + (motoRow.HasseiGaku3KessanNashi * katamari)
+        sakiRow.HasseiGaku3KessanNashi = sakiRow.HasseiGaku3KessanNashi + (motoRow.HasseiGaku3KessanNashi * sign)
 
-        sakiRow.HasseiGaku4KessanNashi = sakiRow.HasseiGaku4KessanNashi + (motoRow.HasseiGaku4KessanNashi * katamari)
+        sakiRow.HasseiGaku4KessanNashi = sakiRow.HasseiGaku4KessanNashi + (motoRow.HasseiGaku4KessanNashi * sign)
 
-        sakiRow.HasseiGaku5KessanNashi = sakiRow.HasseiGaku5KessanNashi + (motoRow.HasseiGaku5KessanNashi * katamari)
+        sakiRow.HasseiGaku5KessanNashi = sakiRow.HasseiGaku5KessanNashi + (motoRow.HasseiGaku5KessanNashi * sign)
 
-        sakiRow.HasseiGaku6KessanNashi = sakiRow.HasseiGaku6KessanNashi + (motoRow.HasseiGaku6KessanNashi * katamari)
+        sakiRow.HasseiGaku6KessanNashi = sakiRow.HasseiGaku6KessanNashi + (motoRow.HasseiGaku6KessanNashi * sign)
 
-        sakiRow.HasseiGaku7KessanNashi = sakiRow.HasseiGaku7KessanNashi + (motoRow.HasseiGaku7KessanNashi * katamari)
+        sakiRow.HasseiGaku7KessanNashi = sakiRow.HasseiGaku7KessanNashi + (motoRow.HasseiGaku7KessanNashi * sign)
 
-        sakiRow.HasseiGaku8KessanNashi = sakiRow.HasseiGaku8KessanNashi + (motoRow.HasseiGaku8KessanNashi * katamari)
+        sakiRow.HasseiGaku8KessanNashi = sakiRow.HasseiGaku8KessanNashi + (motoRow.HasseiGaku8KessanNashi * sign)
 
-        sakiRow.HasseiGaku9KessanNashi = sakiRow.HasseiGaku9KessanNashi + (motoRow.HasseiGaku9KessanNashi * katamari)
+        sakiRow.HasseiGaku9KessanNashi = sakiRow.HasseiGaku9KessanNashi + (motoRow.HasseiGaku9KessanNashi * sign)
 
-        sakiRow.HasseiGaku10KessanNashi = sakiRow.HasseiGaku10KessanNashi + (motoRow.HasseiGaku10KessanNashi * katamari)
+        sakiRow.HasseiGaku10KessanNashi = sakiRow.HasseiGaku10KessanNashi + (motoRow.HasseiGaku10KessanNashi * sign)
 
-        sakiRow.HasseiGaku11KessanNashi = sakiRow.HasseiGaku11KessanNashi + (motoRow.HasseiGaku11KessanNashi * katamari)
+        sakiRow.HasseiGaku11KessanNashi = sakiRow.HasseiGaku11KessanNashi + (motoRow.HasseiGaku11KessanNashi * sign)
 
-        sakiRow.HasseiGaku12KessanNashi = sakiRow.HasseiGaku12KessanNashi + (motoRow.HasseiGaku12KessanNashi * katamari)
+        sakiRow.HasseiGaku12KessanNashi = sakiRow.HasseiGaku12KessanNashi + (motoRow.HasseiGaku12KessanNashi * sign)
 
-        sakiRow.HasseiGaku13KessanNashi = sakiRow.HasseiGaku13KessanNashi + (motoRow.HasseiGaku13KessanNashi * katamari)
+        sakiRow.HasseiGaku13KessanNashi = sakiRow.HasseiGaku13KessanNashi + (motoRow.HasseiGaku13KessanNashi * sign)
 
-        sakiRow.Zandaka1KessanNashi = sakiRow.Zandaka1KessanNashi + (motoRow.Zandaka1KessanNashi * katamari)
+        sakiRow.Zandaka1KessanNashi = sakiRow.Zandaka1KessanNashi + (motoRow.Zandaka1KessanNashi * sign)
 
-        sakiRow.Zandaka2KessanNashi = sakiRow.Zandaka2KessanNashi + (motoRow.Zandaka2KessanNashi * katamari)
+        sakiRow.Zandaka2KessanNashi = sakiRow.Zandaka2KessanNashi + (motoRow.Zandaka2KessanNashi * sign)
 
-        sakiRow.Zandaka3KessanNashi = sakiRow.Zandaka3KessanNashi + (motoRow.Zandaka3KessanNashi * katamari)
+        sakiRow.Zandaka3KessanNashi = sakiRow.Zandaka3KessanNashi + (motoRow.Zandaka3KessanNashi * sign)
 
-        sakiRow.Zandaka4KessanNashi = sakiRow.Zandaka4KessanNashi + (motoRow.Zandaka4KessanNashi * katamari)
+        sakiRow.Zandaka4KessanNashi = sakiRow.Zandaka4KessanNashi + (motoRow.Zandaka4KessanNashi * sign)
 
-        sakiRow.Zandaka5KessanNashi = sakiRow.Zandaka5KessanNashi + (motoRow.Zandaka5KessanNashi * katamari)
+        sakiRow.Zandaka5KessanNashi = sakiRow.Zandaka5KessanNashi + (motoRow.Zandaka5KessanNashi * sign)
 
-        sakiRow.Zandaka6KessanNashi = sakiRow.Zandaka6KessanNashi + (motoRow.Zandaka6KessanNashi * katamari)
+        sakiRow.Zandaka6KessanNashi = sakiRow.Zandaka6KessanNashi + (motoRow.Zandaka6KessanNashi * sign)
 
-        sakiRow.Zandaka7KessanNashi = sakiRow.Zandaka7KessanNashi + (motoRow.Zandaka7KessanNashi * katamari)
+        sakiRow.Zandaka7KessanNashi = sakiRow.Zandaka7KessanNashi + (motoRow.Zandaka7KessanNashi * sign)
 
-        sakiRow.Zandaka8KessanNashi = sakiRow.Zandaka8KessanNashi + (motoRow.Zandaka8KessanNashi * katamari)
+        sakiRow.Zandaka8KessanNashi = sakiRow.Zandaka8KessanNashi + (motoRow.Zandaka8KessanNashi * sign)
 
-        sakiRow.Zandaka9KessanNashi = sakiRow.Zandaka9KessanNashi + (motoRow.Zandaka9KessanNashi * katamari)
+        sakiRow.Zandaka9KessanNashi = sakiRow.Zandaka9KessanNashi + (motoRow.Zandaka9KessanNashi * sign)
 
-        sakiRow.Zandaka10KessanNashi = sakiRow.Zandaka10KessanNashi + (motoRow.Zandaka10KessanNashi * katamari)
+        sakiRow.Zandaka10KessanNashi = sakiRow.Zandaka10KessanNashi + (motoRow.Zandaka10KessanNashi * sign)
 
-        sakiRow.Zandaka11KessanNashi = sakiRow.Zandaka11KessanNashi + (motoRow.Zandaka11KessanNashi * katamari)
+        sakiRow.Zandaka11KessanNashi = sakiRow.Zandaka11KessanNashi + (motoRow.Zandaka11KessanNashi * sign)
 
-        sakiRow.Zandaka12KessanNashi = sakiRow.Zandaka12KessanNashi + (motoRow.Zandaka12KessanNashi * katamari)
+        sakiRow.Zandaka12KessanNashi = sakiRow.Zandaka12KessanNashi + (motoRow.Zandaka12KessanNashi * sign)
 
-        sakiRow.Zandaka13KessanNashi = sakiRow.Zandaka13KessanNashi + (motoRow.Zandaka13KessanNashi * katamari)
+        sakiRow.Zandaka13KessanNashi = sakiRow.Zandaka13KessanNashi + (motoRow.Zandaka13KessanNashi * sign)
         '------------配賦額------------
 
-        sakiRow.HaifuHasseiGaku1KessanNashi = sakiRow.HaifuHasseiGaku1KessanNashi + (motoRow.HaifuHasseiGaku1KessanNashi * katamari)
+        sakiRow.HaifuHasseiGaku1KessanNashi = sakiRow.HaifuHasseiGaku1KessanNashi + (motoRow.HaifuHasseiGaku1KessanNashi * sign)
 
-        sakiRow.HaifuHasseiGaku2KessanNashi = sakiRow.HaifuHasseiGaku2KessanNashi + (motoRow.HaifuHasseiGaku2KessanNashi * katamari)
+        sakiRow.HaifuHasseiGaku2KessanNashi = sakiRow.HaifuHasseiGaku2KessanNashi + (motoRow.HaifuHasseiGaku2KessanNashi * sign)
 
-        sakiRow.HaifuHasseiGaku3KessanNashi = sakiRow.HaifuHasseiGaku3KessanNashi + (motoRow.HaifuHasseiGaku3KessanNashi * katamari)
+        sakiRow.HaifuHasseiGaku3KessanNashi = sakiRow.HaifuHasseiGaku3KessanNashi + (motoRow.HaifuHasseiGaku3KessanNashi * sign)
 
-        sakiRow.HaifuHasseiGaku4KessanNashi = sakiRow.HaifuHasseiGaku4KessanNashi + (motoRow.HaifuHasseiGaku4KessanNashi * katamari)
+        sakiRow.HaifuHasseiGaku4KessanNashi = sakiRow.HaifuHasseiGaku4KessanNashi + (motoRow.HaifuHasseiGaku4KessanNashi * sign)
 
-        sakiRow.HaifuHasseiGaku5KessanNashi = sakiRow.HaifuHasseiGaku5KessanNashi + (motoRow.HaifuHasseiGaku5KessanNashi * katamari)
+        sakiRow.HaifuHasseiGaku5KessanNashi = sakiRow.HaifuHasseiGaku5KessanNashi + (motoRow.HaifuHasseiGaku5KessanNashi * sign)
 
-        sakiRow.HaifuHasseiGaku6KessanNashi = sakiRow.HaifuHasseiGaku6KessanNashi + (motoRow.HaifuHasseiGaku6KessanNashi * katamari)
+        sakiRow.HaifuHasseiGaku6KessanNashi = sakiRow.HaifuHasseiGaku6KessanNashi + (motoRow.HaifuHasseiGaku6KessanNashi * sign)
 
-        sakiRow.HaifuHasseiGaku7KessanNashi = sakiRow.HaifuHasseiGaku7KessanNashi + (motoRow.HaifuHasseiGaku7KessanNashi * katamari)
+        sakiRow.HaifuHasseiGaku7KessanNashi = sakiRow.HaifuHasseiGaku7KessanNashi + (motoRow.HaifuHasseiGaku7KessanNashi * sign)
 
-        sakiRow.HaifuHasseiGaku8KessanNashi = sakiRow.HaifuHasseiGaku8KessanNashi + (motoRow.HaifuHasseiGaku8KessanNashi * katamari)
+        sakiRow.HaifuHasseiGaku8KessanNashi = sakiRow.HaifuHasseiGaku8KessanNashi + (motoRow.HaifuHasseiGaku8KessanNashi * sign)
 
-        sakiRow.HaifuHasseiGaku9KessanNashi = sakiRow.HaifuHasseiGaku9KessanNashi + (motoRow.HaifuHasseiGaku9KessanNashi * katamari)
+        sakiRow.HaifuHasseiGaku9KessanNashi = sakiRow.HaifuHasseiGaku9KessanNashi + (motoRow.HaifuHasseiGaku9KessanNashi * sign)
 
-        sakiRow.HaifuHasseiGaku10KessanNashi = sakiRow.HaifuHasseiGaku10KessanNashi + (motoRow.HaifuHasseiGaku10KessanNashi * katamari)
+        sakiRow.HaifuHasseiGaku10KessanNashi = sakiRow.HaifuHasseiGaku10KessanNashi + (motoRow.HaifuHasseiGaku10KessanNashi * sign)
 
-        sakiRow.HaifuHasseiGaku11KessanNashi = sakiRow.HaifuHasseiGaku11KessanNashi + (motoRow.HaifuHasseiGaku11KessanNashi * katamari)
+        sakiRow.HaifuHasseiGaku11KessanNashi = sakiRow.HaifuHasseiGaku11KessanNashi + (motoRow.HaifuHasseiGaku11KessanNashi * sign)
 
-        sakiRow.HaifuHasseiGaku12KessanNashi = sakiRow.HaifuHasseiGaku12KessanNashi + (motoRow.HaifuHasseiGaku12KessanNashi * katamari)
+        sakiRow.HaifuHasseiGaku12KessanNashi = sakiRow.HaifuHasseiGaku12KessanNashi + (motoRow.HaifuHasseiGaku12KessanNashi * sign)
 
-        sakiRow.HaifuHasseiGaku13KessanNashi = sakiRow.HaifuHasseiGaku13KessanNashi + (motoRow.HaifuHasseiGaku13KessanNashi * katamari)
+        sakiRow.HaifuHasseiGaku13KessanNashi = sakiRow.HaifuHasseiGaku13KessanNashi + (motoRow.HaifuHasseiGaku13KessanNashi * sign)
 
-        sakiRow.HaifuRuikeiGaku1KessanNashi = sakiRow.HaifuRuikeiGaku1KessanNashi + (motoRow.HaifuRuikeiGaku1KessanNashi * katamari)
+        sakiRow.HaifuRuikeiGaku1KessanNashi = sakiRow.HaifuRuikeiGaku1KessanNashi + (motoRow.HaifuRuikeiGaku1KessanNashi * sign)
 
-        sakiRow.HaifuRuikeiGaku2KessanNashi = sakiRow.HaifuRuikeiGaku2KessanNashi + (motoRow.HaifuRuikeiGaku2KessanNashi * katamari)
+        sakiRow.HaifuRuikeiGaku2KessanNashi = sakiRow.HaifuRuikeiGaku2KessanNashi + (motoRow.HaifuRuikeiGaku2KessanNashi * sign)
 
-        sakiRow.HaifuRuikeiGaku3KessanNashi = sakiRow.HaifuRuikeiGaku3KessanNashi + (motoRow.HaifuRuikeiGaku3KessanNashi * katamari)
+        sakiRow.HaifuRuikeiGaku3KessanNashi = sakiRow.HaifuRuikeiGaku3KessanNashi + (motoRow.HaifuRuikeiGaku3KessanNashi * sign)
 
-        sakiRow.HaifuRuikeiGaku4KessanNashi = sakiRow.HaifuRuikeiGaku4KessanNashi + (motoRow.HaifuRuikeiGaku4KessanNashi * katamari)
+        sakiRow.HaifuRuikeiGaku4KessanNashi = sakiRow.HaifuRuikeiGaku4KessanNashi + (motoRow.HaifuRuikeiGaku4KessanNashi * sign)
 
-        sakiRow.HaifuRuikeiGaku5KessanNashi = sakiRow.HaifuRuikeiGaku5KessanNashi + (motoRow.HaifuRuikeiGaku5KessanNashi * katamari)
+        sakiRow.HaifuRuikeiGaku5KessanNashi = sakiRow.HaifuRuikeiGaku5KessanNashi + (motoRow.HaifuRuikeiGaku5KessanNashi * sign)
 
-        sakiRow.HaifuRuikeiGaku6KessanNashi = sakiRow.HaifuRuikeiGaku6KessanNashi + (motoRow.HaifuRuikeiGaku6KessanNashi * katamari)
+        sakiRow.HaifuRuikeiGaku6KessanNashi = sakiRow.HaifuRuikeiGaku6KessanNashi + (motoRow.HaifuRuikeiGaku6KessanNashi * sign)
 
-        sakiRow.HaifuRuikeiGaku7KessanNashi = sakiRow.HaifuRuikeiGaku7KessanNashi + (motoRow.HaifuRuikeiGaku7KessanNashi * katamari)
+        sakiRow.HaifuRuikeiGaku7KessanNashi = sakiRow.HaifuRuikeiGaku7KessanNashi + (motoRow.HaifuRuikeiGaku7KessanNashi * sign)
 
-        sakiRow.HaifuRuikeiGaku8KessanNashi = sakiRow.HaifuRuikeiGaku8KessanNashi + (motoRow.HaifuRuikeiGaku8KessanNashi * katamari)
+        sakiRow.HaifuRuikeiGaku8KessanNashi = sakiRow.HaifuRuikeiGaku8KessanNashi + (motoRow.HaifuRuikeiGaku8KessanNashi * sign)
 
-        sakiRow.HaifuRuikeiGaku9KessanNashi = sakiRow.HaifuRuikeiGaku9KessanNashi + (motoRow.HaifuRuikeiGaku9KessanNashi * katamari)
+        sakiRow.HaifuRuikeiGaku9KessanNashi = sakiRow.HaifuRuikeiGaku9KessanNashi + (motoRow.HaifuRuikeiGaku9KessanNashi * sign)
 
-        sakiRow.HaifuRuikeiGaku10KessanNashi = sakiRow.HaifuRuikeiGaku10KessanNashi + (motoRow.HaifuRuikeiGaku10KessanNashi * katamari)
+        sakiRow.HaifuRuikeiGaku10KessanNashi = sakiRow.HaifuRuikeiGaku10KessanNashi + (motoRow.HaifuRuikeiGaku10KessanNashi * sign)
 
-        sakiRow.HaifuRuikeiGaku11KessanNashi = sakiRow.HaifuRuikeiGaku11KessanNashi + (motoRow.HaifuRuikeiGaku11KessanNashi * katamari)
+        sakiRow.HaifuRuikeiGaku11KessanNashi = sakiRow.HaifuRuikeiGaku11KessanNashi + (motoRow.HaifuRuikeiGaku11KessanNashi * sign)
 
-        sakiRow.HaifuRuikeiGaku12KessanNashi = sakiRow.HaifuRuikeiGaku12KessanNashi + (motoRow.HaifuRuikeiGaku12KessanNashi * katamari)
+        sakiRow.HaifuRuikeiGaku12KessanNashi = sakiRow.HaifuRuikeiGaku12KessanNashi + (motoRow.HaifuRuikeiGaku12KessanNashi * sign)
 
-        sakiRow.HaifuRuikeiGaku13KessanNashi = sakiRow.HaifuRuikeiGaku13KessanNashi + (motoRow.HaifuRuikeiGaku13KessanNashi * katamari)
+        sakiRow.HaifuRuikeiGaku13KessanNashi = sakiRow.HaifuRuikeiGaku13KessanNashi + (motoRow.HaifuRuikeiGaku13KessanNashi * sign)
         '----------------ここまで-------------------
 
-        sakiRow.KarikataHasseiGaku1 = sakiRow.KarikataHasseiGaku1 + (motoRow.KarikataHasseiGaku1 * katamari)
+        sakiRow.KarikataHasseiGaku1 = sakiRow.KarikataHasseiGaku1 + (motoRow.KarikataHasseiGaku1 * sign)
 
-        sakiRow.KarikataHasseiGaku2 = sakiRow.KarikataHasseiGaku2 + (motoRow.KarikataHasseiGaku2 * katamari)
+        sakiRow.KarikataHasseiGaku2 = sakiRow.KarikataHasseiGaku2 + (motoRow.KarikataHasseiGaku2 * sign)
 
-        sakiRow.KarikataHasseiGaku3 = sakiRow.KarikataHasseiGaku3 + (motoRow.KarikataHasseiGaku3 * katamari)
+        sakiRow.KarikataHasseiGaku3 = sakiRow.KarikataHasseiGaku3 + (motoRow.KarikataHasseiGaku3 * sign)
 
-        sakiRow.KarikataHasseiGaku4 = sakiRow.KarikataHasseiGaku4 + (motoRow.KarikataHasseiGaku4 * katamari)
+        sakiRow.KarikataHasseiGaku4 = sakiRow.KarikataHasseiGaku4 + (motoRow.KarikataHasseiGaku4 * sign)
 
-        sakiRow.KarikataHasseiGaku5 = sakiRow.KarikataHasseiGaku5 + (motoRow.KarikataHasseiGaku5 * katamari)
+        sakiRow.KarikataHasseiGaku5 = sakiRow.KarikataHasseiGaku5 + (motoRow.KarikataHasseiGaku5 * sign)
 
-        sakiRow.KarikataHasseiGaku6 = sakiRow.KarikataHasseiGaku6 + (motoRow.KarikataHasseiGaku6 * katamari)
+        sakiRow.KarikataHasseiGaku6 = sakiRow.KarikataHasseiGaku6 + (motoRow.KarikataHasseiGaku6 * sign)
 
-        sakiRow.KarikataHasseiGaku7 = sakiRow.KarikataHasseiGaku7 + (motoRow.KarikataHasseiGaku7 * katamari)
+        sakiRow.KarikataHasseiGaku7 = sakiRow.KarikataHasseiGaku7 + (motoRow.KarikataHasseiGaku7 * sign)
 
-        sakiRow.KarikataHasseiGaku8 = sakiRow.KarikataHasseiGaku8 + (motoRow.KarikataHasseiGaku8 * katamari)
+        sakiRow.KarikataHasseiGaku8 = sakiRow.KarikataHasseiGaku8 + (motoRow.KarikataHasseiGaku8 * sign)
 
-        sakiRow.KarikataHasseiGaku9 = sakiRow.KarikataHasseiGaku9 + (motoRow.KarikataHasseiGaku9 * katamari)
+        sakiRow.KarikataHasseiGaku9 = sakiRow.KarikataHasseiGaku9 + (motoRow.KarikataHasseiGaku9 * sign)
 
-        sakiRow.KarikataHasseiGaku10 = sakiRow.KarikataHasseiGaku10 + (motoRow.KarikataHasseiGaku10 * katamari)
+        sakiRow.KarikataHasseiGaku10 = sakiRow.KarikataHasseiGaku10 + (motoRow.KarikataHasseiGaku10 * sign)
 
-        sakiRow.KarikataHasseiGaku11 = sakiRow.KarikataHasseiGaku11 + (motoRow.KarikataHasseiGaku11 * katamari)
+        sakiRow.KarikataHasseiGaku11 = sakiRow.KarikataHasseiGaku11 + (motoRow.KarikataHasseiGaku11 * sign)
 
-        sakiRow.KarikataHasseiGaku12 = sakiRow.KarikataHasseiGaku12 + (motoRow.KarikataHasseiGaku12 * katamari)
+        sakiRow.KarikataHasseiGaku12 = sakiRow.KarikataHasseiGaku12 + (motoRow.KarikataHasseiGaku12 * sign)
 
-        sakiRow.KarikataHasseiGaku13 = sakiRow.KarikataHasseiGaku13 + (motoRow.KarikataHasseiGaku13 * katamari)
+        sakiRow.KarikataHasseiGaku13 = sakiRow.KarikataHasseiGaku13 + (motoRow.KarikataHasseiGaku13 * sign)
 
-        sakiRow.KashikataHasseiGaku1 = sakiRow.KashikataHasseiGaku1 + (motoRow.KashikataHasseiGaku1 * katamari)
+        sakiRow.KashikataHasseiGaku1 = sakiRow.KashikataHasseiGaku1 + (motoRow.KashikataHasseiGaku1 * sign)
 
-        sakiRow.KashikataHasseiGaku2 = sakiRow.KashikataHasseiGaku2 + (motoRow.KashikataHasseiGaku2 * katamari)
+        sakiRow.KashikataHasseiGaku2 = sakiRow.KashikataHasseiGaku2 + (motoRow.KashikataHasseiGaku2 * sign)
 
-        sakiRow.KashikataHasseiGaku3 = sakiRow.KashikataHasseiGaku3 + (motoRow.KashikataHasseiGaku3 * katamari)
+        sakiRow.KashikataHasseiGaku3 = sakiRow.KashikataHasseiGaku3 + (motoRow.KashikataHasseiGaku3 * sign)
 
-        sakiRow.KashikataHasseiGaku4 = sakiRow.KashikataHasseiGaku4 + (motoRow.KashikataHasseiGaku4 * katamari)
+        sakiRow.KashikataHasseiGaku4 = sakiRow.KashikataHasseiGaku4 + (motoRow.KashikataHasseiGaku4 * sign)
 
-        sakiRow.KashikataHasseiGaku5 = sakiRow.KashikataHasseiGaku5 + (motoRow.KashikataHasseiGaku5 * katamari)
+        sakiRow.KashikataHasseiGaku5 = sakiRow.KashikataHasseiGaku5 + (motoRow.KashikataHasseiGaku5 * sign)
 
-        sakiRow.KashikataHasseiGaku6 = sakiRow.KashikataHasseiGaku6 + (motoRow.KashikataHasseiGaku6 * katamari)
+        sakiRow.KashikataHasseiGaku6 = sakiRow.KashikataHasseiGaku6 + (motoRow.KashikataHasseiGaku6 * sign)
 
-        sakiRow.KashikataHasseiGaku7 = sakiRow.KashikataHasseiGaku7 + (motoRow.KashikataHasseiGaku7 * katamari)
+        sakiRow.KashikataHasseiGaku7 = sakiRow.KashikataHasseiGaku7 + (motoRow.KashikataHasseiGaku7 * sign)
 
-        sakiRow.KashikataHasseiGaku8 = sakiRow.KashikataHasseiGaku8 + (motoRow.KashikataHasseiGaku8 * katamari)
+        sakiRow.KashikataHasseiGaku8 = sakiRow.KashikataHasseiGaku8 + (motoRow.KashikataHasseiGaku8 * sign)
 
-        sakiRow.KashikataHasseiGaku9 = sakiRow.KashikataHasseiGaku9 + (motoRow.KashikataHasseiGaku9 * katamari)
+        sakiRow.KashikataHasseiGaku9 = sakiRow.KashikataHasseiGaku9 + (motoRow.KashikataHasseiGaku9 * sign)
 
-        sakiRow.KashikataHasseiGaku10 = sakiRow.KashikataHasseiGaku10 + (motoRow.KashikataHasseiGaku10 * katamari)
+        sakiRow.KashikataHasseiGaku10 = sakiRow.KashikataHasseiGaku10 + (motoRow.KashikataHasseiGaku10 * sign)
 
-        sakiRow.KashikataHasseiGaku11 = sakiRow.KashikataHasseiGaku11 + (motoRow.KashikataHasseiGaku11 * katamari)
+        sakiRow.KashikataHasseiGaku11 = sakiRow.KashikataHasseiGaku11 + (motoRow.KashikataHasseiGaku11 * sign)
 
-        sakiRow.KashikataHasseiGaku12 = sakiRow.KashikataHasseiGaku12 + (motoRow.KashikataHasseiGaku12 * katamari)
+        sakiRow.KashikataHasseiGaku12 = sakiRow.KashikataHasseiGaku12 + (motoRow.KashikataHasseiGaku12 * sign)
 
-        sakiRow.KashikataHasseiGaku13 = sakiRow.KashikataHasseiGaku13 + (motoRow.KashikataHasseiGaku13 * katamari)
+        sakiRow.KashikataHasseiGaku13 = sakiRow.KashikataHasseiGaku13 + (motoRow.KashikataHasseiGaku13 * sign)
 
-        sakiRow.HasseiGaku1 = sakiRow.HasseiGaku1 + (motoRow.HasseiGaku1 * katamari)
+        sakiRow.HasseiGaku1 = sakiRow.HasseiGaku1 + (motoRow.HasseiGaku1 * sign)
 
-        sakiRow.HasseiGaku2 = sakiRow.HasseiGaku2 + (motoRow.HasseiGaku2 * katamari)
+        sakiRow.HasseiGaku2 = sakiRow.HasseiGaku2 + (motoRow.HasseiGaku2 * sign)
 
-        sakiRow.HasseiGaku3 = sakiRow.HasseiGaku3 + (motoRow.HasseiGaku3 * katamari)
+        sakiRow.HasseiGaku3 = sakiRow.HasseiGaku3 + (motoRow.HasseiGaku3 * sign)
 
-        sakiRow.HasseiGaku4 = sakiRow.HasseiGaku4 + (motoRow.HasseiGaku4 * katamari)
+        sakiRow.HasseiGaku4 = sakiRow.HasseiGaku4 + (motoRow.HasseiGaku4 * sign)
 
-        sakiRow.HasseiGaku5 = sakiRow.HasseiGaku5 + (motoRow.HasseiGaku5 * katamari)
+        sakiRow.HasseiGaku5 = sakiRow.HasseiGaku5 + (motoRow.HasseiGaku5 * sign)
 
-        sakiRow.HasseiGaku6 = sakiRow.HasseiGaku6 + (motoRow.HasseiGaku6 * katamari)
+        sakiRow.HasseiGaku6 = sakiRow.HasseiGaku6 + (motoRow.HasseiGaku6 * sign)
 
-        sakiRow.HasseiGaku7 = sakiRow.HasseiGaku7 + (motoRow.HasseiGaku7 * katamari)
+        sakiRow.HasseiGaku7 = sakiRow.HasseiGaku7 + (motoRow.HasseiGaku7 * sign)
 
-        sakiRow.HasseiGaku8 = sakiRow.HasseiGaku8 + (motoRow.HasseiGaku8 * katamari)
+        sakiRow.HasseiGaku8 = sakiRow.HasseiGaku8 + (motoRow.HasseiGaku8 * sign)
 
-        sakiRow.HasseiGaku9 = sakiRow.HasseiGaku9 + (motoRow.HasseiGaku9 * katamari)
+        sakiRow.HasseiGaku9 = sakiRow.HasseiGaku9 + (motoRow.HasseiGaku9 * sign)
 
-        sakiRow.HasseiGaku10 = sakiRow.HasseiGaku10 + (motoRow.HasseiGaku10 * katamari)
+        sakiRow.HasseiGaku10 = sakiRow.HasseiGaku10 + (motoRow.HasseiGaku10 * sign)
 
-        sakiRow.HasseiGaku11 = sakiRow.HasseiGaku11 + (motoRow.HasseiGaku11 * katamari)
+        sakiRow.HasseiGaku11 = sakiRow.HasseiGaku11 + (motoRow.HasseiGaku11 * sign)
 
-        sakiRow.HasseiGaku12 = sakiRow.HasseiGaku12 + (motoRow.HasseiGaku12 * katamari)
+        sakiRow.HasseiGaku12 = sakiRow.HasseiGaku12 + (motoRow.HasseiGaku12 * sign)
 
-        sakiRow.HasseiGaku13 = sakiRow.HasseiGaku13 + (motoRow.HasseiGaku13 * katamari)
+        sakiRow.HasseiGaku13 = sakiRow.HasseiGaku13 + (motoRow.HasseiGaku13 * sign)
 
-        sakiRow.Zandaka1 = sakiRow.Zandaka1 + (motoRow.Zandaka1 * katamari)
+        sakiRow.Zandaka1 = sakiRow.Zandaka1 + (motoRow.Zandaka1 * sign)
 
-        sakiRow.Zandaka2 = sakiRow.Zandaka2 + (motoRow.Zandaka2 * katamari)
+        sakiRow.Zandaka2 = sakiRow.Zandaka2 + (motoRow.Zandaka2 * sign)
 
-        sakiRow.Zandaka3 = sakiRow.Zandaka3 + (motoRow.Zandaka3 * katamari)
+        sakiRow.Zandaka3 = sakiRow.Zandaka3 + (motoRow.Zandaka3 * sign)
 
-        sakiRow.Zandaka4 = sakiRow.Zandaka4 + (motoRow.Zandaka4 * katamari)
+        sakiRow.Zandaka4 = sakiRow.Zandaka4 + (motoRow.Zandaka4 * sign)
 
-        sakiRow.Zandaka5 = sakiRow.Zandaka5 + (motoRow.Zandaka5 * katamari)
+        sakiRow.Zandaka5 = sakiRow.Zandaka5 + (motoRow.Zandaka5 * sign)
 
-        sakiRow.Zandaka6 = sakiRow.Zandaka6 + (motoRow.Zandaka6 * katamari)
+        sakiRow.Zandaka6 = sakiRow.Zandaka6 + (motoRow.Zandaka6 * sign)
 
-        sakiRow.Zandaka7 = sakiRow.Zandaka7 + (motoRow.Zandaka7 * katamari)
+        sakiRow.Zandaka7 = sakiRow.Zandaka7 + (motoRow.Zandaka7 * sign)
 
-        sakiRow.Zandaka8 = sakiRow.Zandaka8 + (motoRow.Zandaka8 * katamari)
+        sakiRow.Zandaka8 = sakiRow.Zandaka8 + (motoRow.Zandaka8 * sign)
 
-        sakiRow.Zandaka9 = sakiRow.Zandaka9 + (motoRow.Zandaka9 * katamari)
+        sakiRow.Zandaka9 = sakiRow.Zandaka9 + (motoRow.Zandaka9 * sign)
 
-        sakiRow.Zandaka10 = sakiRow.Zandaka10 + (motoRow.Zandaka10 * katamari)
+        sakiRow.Zandaka10 = sakiRow.Zandaka10 + (motoRow.Zandaka10 * sign)
 
-        sakiRow.Zandaka11 = sakiRow.Zandaka11 + (motoRow.Zandaka11 * katamari)
+        sakiRow.Zandaka11 = sakiRow.Zandaka11 + (motoRow.Zandaka11 * sign)
 
-        sakiRow.Zandaka12 = sakiRow.Zandaka12 + (motoRow.Zandaka12 * katamari)
+        sakiRow.Zandaka12 = sakiRow.Zandaka12 + (motoRow.Zandaka12 * sign)
 
-        sakiRow.Zandaka13 = sakiRow.Zandaka13 + (motoRow.Zandaka13 * katamari)
+        sakiRow.Zandaka13 = sakiRow.Zandaka13 + (motoRow.Zandaka13 * sign)
 
         '------------配賦額------------
-        sakiRow.HaifuHasseiGaku1 = sakiRow.HaifuHasseiGaku1 + (motoRow.HaifuHasseiGaku1 * katamari)
+        sakiRow.HaifuHasseiGaku1 = sakiRow.HaifuHasseiGaku1 + (motoRow.HaifuHasseiGaku1 * sign)
 
-        sakiRow.HaifuHasseiGaku2 = sakiRow.HaifuHasseiGaku2 + (motoRow.HaifuHasseiGaku2 * katamari)
+        sakiRow.HaifuHasseiGaku2 = sakiRow.HaifuHasseiGaku2 + (motoRow.HaifuHasseiGaku2 * sign)
 
-        sakiRow.HaifuHasseiGaku3 = sakiRow.HaifuHasseiGaku3 + (motoRow.HaifuHasseiGaku3 * katamari)
+        sakiRow.HaifuHasseiGaku3 = sakiRow.HaifuHasseiGaku3 + (motoRow.HaifuHasseiGaku3 * sign)
 
-        sakiRow.HaifuHasseiGaku4 = sakiRow.HaifuHasseiGaku4 + (motoRow.HaifuHasseiGaku4 * katamari)
+        sakiRow.HaifuHasseiGaku4 = sakiRow.HaifuHasseiGaku4 + (motoRow.HaifuHasseiGaku4 * sign)
 
-        sakiRow.HaifuHasseiGaku5 = sakiRow.HaifuHasseiGaku5 + (motoRow.HaifuHasseiGaku5 * katamari)
+        sakiRow.HaifuHasseiGaku5 = sakiRow.HaifuHasseiGaku5 + (motoRow.HaifuHasseiGaku5 * sign)
 
-        sakiRow.HaifuHasseiGaku6 = sakiRow.HaifuHasseiGaku6 + (motoRow.HaifuHasseiGaku6 * katamari)
+        sakiRow.HaifuHasseiGaku6 = sakiRow.HaifuHasseiGaku6 + (motoRow.HaifuHasseiGaku6 * sign)
 
-        sakiRow.HaifuHasseiGaku7 = sakiRow.HaifuHasseiGaku7 + (motoRow.HaifuHasseiGaku7 * katamari)
+        sakiRow.HaifuHasseiGaku7 = sakiRow.HaifuHasseiGaku7 + (motoRow.HaifuHasseiGaku7 * sign)
 
-        sakiRow.HaifuHasseiGaku8 = sakiRow.HaifuHasseiGaku8 + (motoRow.HaifuHasseiGaku8 * katamari)
+        sakiRow.HaifuHasseiGaku8 = sakiRow.HaifuHasseiGaku8 + (motoRow.HaifuHasseiGaku8 * sign)
 
-        sakiRow.HaifuHasseiGaku9 = sakiRow.HaifuHasseiGaku9 + (motoRow.HaifuHasseiGaku9 * katamari)
+        sakiRow.HaifuHasseiGaku9 = sakiRow.HaifuHasseiGaku9 + (motoRow.HaifuHasseiGaku9 * sign)
 
-        sakiRow.HaifuHasseiGaku10 = sakiRow.HaifuHasseiGaku10 + (motoRow.HaifuHasseiGaku10 * katamari)
+        sakiRow.HaifuHasseiGaku10 = sakiRow.HaifuHasseiGaku10 + (motoRow.HaifuHasseiGaku10 * sign)
 
-        sakiRow.HaifuHasseiGaku11 = sakiRow.HaifuHasseiGaku11 + (motoRow.HaifuHasseiGaku11 * katamari)
+        sakiRow.HaifuHasseiGaku11 = sakiRow.HaifuHasseiGaku11 + (motoRow.HaifuHasseiGaku11 * sign)
 
-        sakiRow.HaifuHasseiGaku12 = sakiRow.HaifuHasseiGaku12 + (motoRow.HaifuHasseiGaku12 * katamari)
+        sakiRow.HaifuHasseiGaku12 = sakiRow.HaifuHasseiGaku12 + (motoRow.HaifuHasseiGaku12 * sign)
 
-        sakiRow.HaifuHasseiGaku13 = sakiRow.HaifuHasseiGaku13 + (motoRow.HaifuHasseiGaku13 * katamari)
+        sakiRow.HaifuHasseiGaku13 = sakiRow.HaifuHasseiGaku13 + (motoRow.HaifuHasseiGaku13 * sign)
 
-        sakiRow.HaifuRuikeiGaku1 = sakiRow.HaifuRuikeiGaku1 + (motoRow.HaifuRuikeiGaku1 * katamari)
+        sakiRow.HaifuRuikeiGaku1 = sakiRow.HaifuRuikeiGaku1 + (motoRow.HaifuRuikeiGaku1 * sign)
 
-        sakiRow.HaifuRuikeiGaku2 = sakiRow.HaifuRuikeiGaku2 + (motoRow.HaifuRuikeiGaku2 * katamari)
+        sakiRow.HaifuRuikeiGaku2 = sakiRow.HaifuRuikeiGaku2 + (motoRow.HaifuRuikeiGaku2 * sign)
 
-        sakiRow.HaifuRuikeiGaku3 = sakiRow.HaifuRuikeiGaku3 + (motoRow.HaifuRuikeiGaku3 * katamari)
+        sakiRow.HaifuRuikeiGaku3 = sakiRow.HaifuRuikeiGaku3 + (motoRow.HaifuRuikeiGaku3 * sign)
 
-        sakiRow.HaifuRuikeiGaku4 = sakiRow.HaifuRuikeiGaku4 + (motoRow.HaifuRuikeiGaku4 * katamari)
+        sakiRow.HaifuRuikeiGaku4 = sakiRow.HaifuRuikeiGaku4 + (motoRow.HaifuRuikeiGaku4 * sign)
 
-        sakiRow.HaifuRuikeiGaku5 = sakiRow.HaifuRuikeiGaku5 + (motoRow.HaifuRuikeiGaku5 * katamari)
+        sakiRow.HaifuRuikeiGaku5 = sakiRow.HaifuRuikeiGaku5 + (motoRow.HaifuRuikeiGaku5 * sign)
 
-        sakiRow.HaifuRuikeiGaku6 = sakiRow.HaifuRuikeiGaku6 + (motoRow.HaifuRuikeiGaku6 * katamari)
+        sakiRow.HaifuRuikeiGaku6 = sakiRow.HaifuRuikeiGaku6 + (motoRow.HaifuRuikeiGaku6 * sign)
 
-        sakiRow.HaifuRuikeiGaku7 = sakiRow.HaifuRuikeiGaku7 + (motoRow.HaifuRuikeiGaku7 * katamari)
+        sakiRow.HaifuRuikeiGaku7 = sakiRow.HaifuRuikeiGaku7 + (motoRow.HaifuRuikeiGaku7 * sign)
 
-        sakiRow.HaifuRuikeiGaku8 = sakiRow.HaifuRuikeiGaku8 + (motoRow.HaifuRuikeiGaku8 * katamari)
+        sakiRow.HaifuRuikeiGaku8 = sakiRow.HaifuRuikeiGaku8 + (motoRow.HaifuRuikeiGaku8 * sign)
 
-        sakiRow.HaifuRuikeiGaku9 = sakiRow.HaifuRuikeiGaku9 + (motoRow.HaifuRuikeiGaku9 * katamari)
+        sakiRow.HaifuRuikeiGaku9 = sakiRow.HaifuRuikeiGaku9 + (motoRow.HaifuRuikeiGaku9 * sign)
 
-        sakiRow.HaifuRuikeiGaku10 = sakiRow.HaifuRuikeiGaku10 + (motoRow.HaifuRuikeiGaku10 * katamari)
+        sakiRow.HaifuRuikeiGaku10 = sakiRow.HaifuRuikeiGaku10 + (motoRow.HaifuRuikeiGaku10 * sign)
 
-        sakiRow.HaifuRuikeiGaku11 = sakiRow.HaifuRuikeiGaku11 + (motoRow.HaifuRuikeiGaku11 * katamari)
+        sakiRow.HaifuRuikeiGaku11 = sakiRow.HaifuRuikeiGaku11 + (motoRow.HaifuRuikeiGaku11 * sign)
 
-        sakiRow.HaifuRuikeiGaku12 = sakiRow.HaifuRuikeiGaku12 + (motoRow.HaifuRuikeiGaku12 * katamari)
+        sakiRow.HaifuRuikeiGaku12 = sakiRow.HaifuRuikeiGaku12 + (motoRow.HaifuRuikeiGaku12 * sign)
 
-        sakiRow.HaifuRuikeiGaku13 = sakiRow.HaifuRuikeiGaku13 + (motoRow.HaifuRuikeiGaku13 * katamari)
+        sakiRow.HaifuRuikeiGaku13 = sakiRow.HaifuRuikeiGaku13 + (motoRow.HaifuRuikeiGaku13 * sign)
         '----------------ここまで-------------------
 
         Return sakiRow
@@ -1941,18 +1941,18 @@ Public Class ZaiBmRengetsuOutputCreateLogic
                                     As CZaiBumonGokeiKamokuYosanData.C_ZaiBumonGokeiKamokuYosanRow
         ' The same sign rule as JoinBumonGokeiZandakaData. Only the twelve monthly budget
         ' columns are summed into the merged row.
-        Dim katamari As Decimal = 1
+        Dim sign As Decimal = 1
         For i As Integer = 0 To chohyoOrderExRow.Length - 1
             If chohyoOrderExRow(i).GyoKbn.Equals("0") Then
                 If motoRow.GokeiNaibuID = chohyoOrderExRow(i).InyoKamokuNaibuID Then
                     If chohyoOrderExRow(i).GyoKbn.Equals("0") Then
                         If chohyoOrderExRow(i).KamokuTotalSeifuKbn.Equals("M") Then
-                            katamari = -1
+                            sign = -1
                             Exit For
                         End If
                     Else
                         If chohyoOrderExRow(i).GokeiSeifuKbn.Equals("M") Then
-                            katamari = -1
+                            sign = -1
                             Exit For
                         End If
                     End If
@@ -1961,29 +1961,29 @@ Public Class ZaiBmRengetsuOutputCreateLogic
         Next
 
 
-        sakiRow.YosanGaku1 = sakiRow.YosanGaku1 + (motoRow.YosanGaku1 * katamari)
+        sakiRow.YosanGaku1 = sakiRow.YosanGaku1 + (motoRow.YosanGaku1 * sign)
 
-        sakiRow.YosanGaku2 = sakiRow.YosanGaku2 + (motoRow.YosanGaku2 * katamari)
+        sakiRow.YosanGaku2 = sakiRow.YosanGaku2 + (motoRow.YosanGaku2 * sign)
 
-        sakiRow.YosanGaku3 = sakiRow.YosanGaku3 + (motoRow.YosanGaku3 * katamari)
+        sakiRow.YosanGaku3 = sakiRow.YosanGaku3 + (motoRow.YosanGaku3 * sign)
 
-        sakiRow.YosanGaku4 = sakiRow.YosanGaku4 + (motoRow.YosanGaku4 * katamari)
+        sakiRow.YosanGaku4 = sakiRow.YosanGaku4 + (motoRow.YosanGaku4 * sign)
 
-        sakiRow.YosanGaku5 = sakiRow.YosanGaku5 + (motoRow.YosanGaku5 * katamari)
+        sakiRow.YosanGaku5 = sakiRow.YosanGaku5 + (motoRow.YosanGaku5 * sign)
 
-        sakiRow.YosanGaku6 = sakiRow.YosanGaku6 + (motoRow.YosanGaku6 * katamari)
+        sakiRow.YosanGaku6 = sakiRow.YosanGaku6 + (motoRow.YosanGaku6 * sign)
 
-        sakiRow.YosanGaku7 = sakiRow.YosanGaku7 + (motoRow.YosanGaku7 * katamari)
+        sakiRow.YosanGaku7 = sakiRow.YosanGaku7 + (motoRow.YosanGaku7 * sign)
 
-        sakiRow.YosanGaku8 = sakiRow.YosanGaku8 + (motoRow.YosanGaku8 * katamari)
+        sakiRow.YosanGaku8 = sakiRow.YosanGaku8 + (motoRow.YosanGaku8 * sign)
 
-        sakiRow.YosanGaku9 = sakiRow.YosanGaku9 + (motoRow.YosanGaku9 * katamari)
+        sakiRow.YosanGaku9 = sakiRow.YosanGaku9 + (motoRow.YosanGaku9 * sign)
 
-        sakiRow.YosanGaku10 = sakiRow.YosanGaku10 + (motoRow.YosanGaku10 * katamari)
+        sakiRow.YosanGaku10 = sakiRow.YosanGaku10 + (motoRow.YosanGaku10 * sign)
 
-        sakiRow.YosanGaku11 = sakiRow.YosanGaku11 + (motoRow.YosanGaku11 * katamari)
+        sakiRow.YosanGaku11 = sakiRow.YosanGaku11 + (motoRow.YosanGaku11 * sign)
 
-        sakiRow.YosanGaku12 = sakiRow.YosanGaku12 + (motoRow.YosanGaku12 * katamari)
+        sakiRow.YosanGaku12 = sakiRow.YosanGaku12 + (motoRow.YosanGaku12 * sign)
 
         Return sakiRow
     End Function
@@ -2648,17 +2648,17 @@ Public Class ZaiBmRengetsuOutputCreateLogic
                             If bumonGokeiZandakaDataRows.Length Then
 
                                 'indexをずらないため
-                                Dim zaikodataIndex = 0
+                                Dim chohyoOrderExIndex = 0
                                 cZaiBumonRengetsuOutputMeisaiRow = meisaiData.C_ZaiBumonRengetsuOutputMeisai.NewC_ZaiBumonRengetsuOutputMeisaiRow
 
-                                ' zaikodataIndex picks the order row whose ID equals the
+                                ' chohyoOrderExIndex picks the order row whose ID equals the
                                 ' result row's GokeiNaibuID. With no match it stays 0, the
                                 ' group's first row. The name, brackets, code, SeifuKbn and
                                 ' KasenKbn all come from that row.
                                 For z As Integer = 0 To chohyoOrderExlist.Length - 1
 
                                     If bumonGokeiZandakaDataRows(0).GokeiNaibuID = chohyoOrderExlist(z).InyoKamokuNaibuID Then
-                                        zaikodataIndex = z
+                                        chohyoOrderExIndex = z
                                         Exit For
                                     End If
 
@@ -2673,68 +2673,68 @@ Public Class ZaiBmRengetsuOutputCreateLogic
                                 cZaiBumonRengetsuOutputMeisaiRow.TitleKbn = zeiJikoOutputMeisaiFlgIndex
 
                                 ' 行連番
-                                cZaiBumonRengetsuOutputMeisaiRow.GyoRenban = chohyoOrderExlist(zaikodataIndex).GyoRenban
+                                cZaiBumonRengetsuOutputMeisaiRow.GyoRenban = chohyoOrderExlist(chohyoOrderExIndex).GyoRenban
 
                                 ' 枝番
                                 cZaiBumonRengetsuOutputMeisaiRow.Edaban = 0
 
                                 ' 行区分
-                                cZaiBumonRengetsuOutputMeisaiRow.GyoKbn = chohyoOrderExlist(zaikodataIndex).GyoKbn
+                                cZaiBumonRengetsuOutputMeisaiRow.GyoKbn = chohyoOrderExlist(chohyoOrderExIndex).GyoKbn
 
                                 ' 表示名_括弧区分
-                                If chohyoOrderExlist(zaikodataIndex).NameKakkoKbn.Equals("0") Then
+                                If chohyoOrderExlist(chohyoOrderExIndex).NameKakkoKbn.Equals("0") Then
                                     cZaiBumonRengetsuOutputMeisaiRow.Kakko1 = ""
                                     cZaiBumonRengetsuOutputMeisaiRow.Kakko2 = ""
-                                ElseIf chohyoOrderExlist(zaikodataIndex).NameKakkoKbn.Equals("1") Then
+                                ElseIf chohyoOrderExlist(chohyoOrderExIndex).NameKakkoKbn.Equals("1") Then
                                     cZaiBumonRengetsuOutputMeisaiRow.Kakko1 = "【"
                                     cZaiBumonRengetsuOutputMeisaiRow.Kakko2 = "】"
-                                ElseIf chohyoOrderExlist(zaikodataIndex).NameKakkoKbn.Equals("2") Then
+                                ElseIf chohyoOrderExlist(chohyoOrderExIndex).NameKakkoKbn.Equals("2") Then
                                     cZaiBumonRengetsuOutputMeisaiRow.Kakko1 = "〔"
                                     cZaiBumonRengetsuOutputMeisaiRow.Kakko2 = "〕"
-                                ElseIf chohyoOrderExlist(zaikodataIndex).NameKakkoKbn.Equals("3") Then
+                                ElseIf chohyoOrderExlist(chohyoOrderExIndex).NameKakkoKbn.Equals("3") Then
                                     cZaiBumonRengetsuOutputMeisaiRow.Kakko1 = "（"
                                     cZaiBumonRengetsuOutputMeisaiRow.Kakko2 = "）"
                                 End If
 
                                 '表示名称区分
-                                If chohyoOrderExlist(zaikodataIndex).NameKbn.Equals("0") Then
+                                If chohyoOrderExlist(chohyoOrderExIndex).NameKbn.Equals("0") Then
                                     '科目表示名
                                     '集計科目表示名
-                                    If chohyoOrderExlist(zaikodataIndex).GyoKbn.Equals("0") Then
+                                    If chohyoOrderExlist(chohyoOrderExIndex).GyoKbn.Equals("0") Then
                                         '行区分：0(科目)の場合は科目集計項目テーブルの科目表示名に置き換える
                                         cZaiBumonRengetsuOutputMeisaiRow.KamokuName = _
-                                        Replace(Replace(chohyoOrderExlist(zaikodataIndex).KamokuHyojiName, " ", ""), "　", "")
+                                        Replace(Replace(chohyoOrderExlist(chohyoOrderExIndex).KamokuHyojiName, " ", ""), "　", "")
 
                                     Else
                                         '行区分：2(集計科目)の場合は集計科目項目テーブルの 集計表示名に置き換える
                                         cZaiBumonRengetsuOutputMeisaiRow.KamokuName = _
-                                        Replace(Replace(chohyoOrderExlist(zaikodataIndex).GokeiHyojiName, " ", ""), "　", "")
+                                        Replace(Replace(chohyoOrderExlist(chohyoOrderExIndex).GokeiHyojiName, " ", ""), "　", "")
 
                                     End If
 
-                                ElseIf chohyoOrderExlist(zaikodataIndex).NameKbn.Equals("1") Then
+                                ElseIf chohyoOrderExlist(chohyoOrderExIndex).NameKbn.Equals("1") Then
                                     '指定表示名_標準
 
                                     cZaiBumonRengetsuOutputMeisaiRow.KamokuName = _
-                                    Replace(Replace(chohyoOrderExlist(zaikodataIndex).ShiteiHyojiNameH, " ", ""), "　", "")
+                                    Replace(Replace(chohyoOrderExlist(chohyoOrderExIndex).ShiteiHyojiNameH, " ", ""), "　", "")
 
                                 End If
 
                                 '科目コード
-                                If chohyoOrderExlist(zaikodataIndex).GyoKbn.Equals("0") Then
+                                If chohyoOrderExlist(chohyoOrderExIndex).GyoKbn.Equals("0") Then
                                     ' A line fed by a single contributing account prints that
                                     ' account's code, even when several order rows share the
                                     ' GyoRenban.
                                     If Not zaiBmGokeiZandakaCount Then
                                         cZaiBumonRengetsuOutputMeisaiRow.KamokuCode = _
-                                        chohyoOrderExlist(zaikodataIndex).KamokuCode.ToString
+                                        chohyoOrderExlist(chohyoOrderExIndex).KamokuCode.ToString
 
-                                    ElseIf chohyoOrderExlist(zaikodataIndex).CodeOutputKbn.Equals("0") Then
+                                    ElseIf chohyoOrderExlist(chohyoOrderExIndex).CodeOutputKbn.Equals("0") Then
                                         cZaiBumonRengetsuOutputMeisaiRow.KamokuCode = _
                                         "****"
                                     Else
                                         cZaiBumonRengetsuOutputMeisaiRow.KamokuCode = _
-                                        chohyoOrderExlist(zaikodataIndex).KamokuCode.ToString
+                                        chohyoOrderExlist(chohyoOrderExIndex).KamokuCode.ToString
                                     End If
 
                                 Else
@@ -2836,7 +2836,7 @@ Public Class ZaiBmRengetsuOutputCreateLogic
                                 End Select
 
                                 '符号区分で判定する
-                                If chohyoOrderExlist(zaikodataIndex).SeifuKbn.Equals("M") Then
+                                If chohyoOrderExlist(chohyoOrderExIndex).SeifuKbn.Equals("M") Then
 
                                     ' This flip acts on the printed amounts after the total
                                     ' has been read, so the ratio below takes the flipped
@@ -2891,7 +2891,7 @@ Public Class ZaiBmRengetsuOutputCreateLogic
                                 ' AmikakeKbn mirrors KasenKbn. The post-processing in
                                 ' CreateReportData may later clear or raise KasenKbn, but it
                                 ' leaves AmikakeKbn as set here.
-                                cZaiBumonRengetsuOutputMeisaiRow.KasenKbn = CInt(chohyoOrderExlist(zaikodataIndex).KasenKbn)
+                                cZaiBumonRengetsuOutputMeisaiRow.KasenKbn = CInt(chohyoOrderExlist(chohyoOrderExIndex).KasenKbn)
 
                                 cZaiBumonRengetsuOutputMeisaiRow.AmikakeKbn = cZaiBumonRengetsuOutputMeisaiRow.KasenKbn
 
@@ -2906,7 +2906,7 @@ Public Class ZaiBmRengetsuOutputCreateLogic
                                 ' Only total-account lines (GyoKbn "2") whose ID is among the
                                 ' RangeKyotsuhiOutput accounts get an allocation sub-row. An
                                 ' empty ID list means no sub-rows at all.
-                                If chohyoOrderExlist(zaikodataIndex).GyoKbn.Equals("2") AndAlso 0 <= Array.IndexOf(Of Integer)(edabanID, bumonGokeiZandakaDataRows(0).GokeiNaibuID) Then
+                                If chohyoOrderExlist(chohyoOrderExIndex).GyoKbn.Equals("2") AndAlso 0 <= Array.IndexOf(Of Integer)(edabanID, bumonGokeiZandakaDataRows(0).GokeiNaibuID) Then
 
                                     blnEdabanFlag = True
 
@@ -2922,13 +2922,13 @@ Public Class ZaiBmRengetsuOutputCreateLogic
 
                                     cZaiBumonRengetsuOutputMeisaiRow.TitleKbn = zeiJikoOutputMeisaiFlgIndex
 
-                                    cZaiBumonRengetsuOutputMeisaiRow.GyoRenban = chohyoOrderExlist(zaikodataIndex).GyoRenban
+                                    cZaiBumonRengetsuOutputMeisaiRow.GyoRenban = chohyoOrderExlist(chohyoOrderExIndex).GyoRenban
 
                                     ' Edaban 1 marks the sub-row. It shares GyoRenban, Tsukisu
                                     ' and BumonCode with its main line, which has Edaban 0.
                                     cZaiBumonRengetsuOutputMeisaiRow.Edaban = 1
 
-                                    cZaiBumonRengetsuOutputMeisaiRow.GyoKbn = chohyoOrderExlist(zaikodataIndex).GyoKbn
+                                    cZaiBumonRengetsuOutputMeisaiRow.GyoKbn = chohyoOrderExlist(chohyoOrderExIndex).GyoKbn
 
                                     cZaiBumonRengetsuOutputMeisaiRow.SetKakko1Null()
                                     cZaiBumonRengetsuOutputMeisaiRow.SetKakko2Null()
@@ -3034,7 +3034,7 @@ Public Class ZaiBmRengetsuOutputCreateLogic
                                             cZaiBumonRengetsuOutputMeisaiRow.RuikeiKingaku = SaisyuGetKingakuedaban(tsukisuu, tsukisuu, 4, bumonGokeiZandakaDataRows(0))
                                     End Select
                                     '符号区分で判定する
-                                    If chohyoOrderExlist(zaikodataIndex).SeifuKbn.Equals("M") Then
+                                    If chohyoOrderExlist(chohyoOrderExIndex).SeifuKbn.Equals("M") Then
 
                                         If Not cZaiBumonRengetsuOutputMeisaiRow.IsKingaku1Null Then cZaiBumonRengetsuOutputMeisaiRow.Kingaku1 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku1 * -1
 
@@ -3078,7 +3078,7 @@ Public Class ZaiBmRengetsuOutputCreateLogic
                                     End If
 
 
-                                    cZaiBumonRengetsuOutputMeisaiRow.KasenKbn = CInt(chohyoOrderExlist(zaikodataIndex).KasenKbn)
+                                    cZaiBumonRengetsuOutputMeisaiRow.KasenKbn = CInt(chohyoOrderExlist(chohyoOrderExIndex).KasenKbn)
 
                                     cZaiBumonRengetsuOutputMeisaiRow.AmikakeKbn = cZaiBumonRengetsuOutputMeisaiRow.KasenKbn
 
@@ -3193,13 +3193,13 @@ Public Class ZaiBmRengetsuOutputCreateLogic
                             If bumonGokeiKamokuYosanRows.Length Then
 
                                 'indexをずらないため
-                                Dim zaikodataIndex = 0
+                                Dim chohyoOrderExIndex = 0
                                 cZaiBumonRengetsuOutputMeisaiRow = meisaiData.C_ZaiBumonRengetsuOutputMeisai.NewC_ZaiBumonRengetsuOutputMeisaiRow
 
                                 For z As Integer = 0 To chohyoOrderExlist.Length - 1
 
                                     If bumonGokeiKamokuYosanRows(0).GokeiNaibuID = chohyoOrderExlist(z).InyoKamokuNaibuID Then
-                                        zaikodataIndex = z
+                                        chohyoOrderExIndex = z
                                         Exit For
                                     End If
 
@@ -3212,65 +3212,65 @@ Public Class ZaiBmRengetsuOutputCreateLogic
                                 cZaiBumonRengetsuOutputMeisaiRow.TitleKbn = zeiJikoOutputMeisaiFlgIndex
 
                                 ' 行連番
-                                cZaiBumonRengetsuOutputMeisaiRow.GyoRenban = chohyoOrderExlist(zaikodataIndex).GyoRenban
+                                cZaiBumonRengetsuOutputMeisaiRow.GyoRenban = chohyoOrderExlist(chohyoOrderExIndex).GyoRenban
 
                                 ' 枝番
                                 cZaiBumonRengetsuOutputMeisaiRow.Edaban = 0
 
                                 ' 行区分
-                                cZaiBumonRengetsuOutputMeisaiRow.GyoKbn = chohyoOrderExlist(zaikodataIndex).GyoKbn
+                                cZaiBumonRengetsuOutputMeisaiRow.GyoKbn = chohyoOrderExlist(chohyoOrderExIndex).GyoKbn
 
                                 ' 表示名_括弧区分
-                                If chohyoOrderExlist(zaikodataIndex).NameKakkoKbn.Equals("0") Then
+                                If chohyoOrderExlist(chohyoOrderExIndex).NameKakkoKbn.Equals("0") Then
                                     cZaiBumonRengetsuOutputMeisaiRow.Kakko1 = ""
                                     cZaiBumonRengetsuOutputMeisaiRow.Kakko2 = ""
-                                ElseIf chohyoOrderExlist(zaikodataIndex).NameKakkoKbn.Equals("1") Then
+                                ElseIf chohyoOrderExlist(chohyoOrderExIndex).NameKakkoKbn.Equals("1") Then
                                     cZaiBumonRengetsuOutputMeisaiRow.Kakko1 = "【"
                                     cZaiBumonRengetsuOutputMeisaiRow.Kakko2 = "】"
-                                ElseIf chohyoOrderExlist(zaikodataIndex).NameKakkoKbn.Equals("2") Then
+                                ElseIf chohyoOrderExlist(chohyoOrderExIndex).NameKakkoKbn.Equals("2") Then
                                     cZaiBumonRengetsuOutputMeisaiRow.Kakko1 = "〔"
                                     cZaiBumonRengetsuOutputMeisaiRow.Kakko2 = "〕"
-                                ElseIf chohyoOrderExlist(zaikodataIndex).NameKakkoKbn.Equals("3") Then
+                                ElseIf chohyoOrderExlist(chohyoOrderExIndex).NameKakkoKbn.Equals("3") Then
                                     cZaiBumonRengetsuOutputMeisaiRow.Kakko1 = "（"
                                     cZaiBumonRengetsuOutputMeisaiRow.Kakko2 = "）"
                                 End If
 
                                 '表示名称区分
-                                If chohyoOrderExlist(zaikodataIndex).NameKbn.Equals("0") Then
+                                If chohyoOrderExlist(chohyoOrderExIndex).NameKbn.Equals("0") Then
                                     '科目表示名
                                     '集計科目表示名
-                                    If chohyoOrderExlist(zaikodataIndex).GyoKbn.Equals("0") Then
+                                    If chohyoOrderExlist(chohyoOrderExIndex).GyoKbn.Equals("0") Then
                                         '行区分：0(科目)の場合は科目集計項目テーブルの科目表示名に置き換える
                                         cZaiBumonRengetsuOutputMeisaiRow.KamokuName = _
-                                        Replace(Replace(chohyoOrderExlist(zaikodataIndex).KamokuHyojiName, " ", ""), "　", "")
+                                        Replace(Replace(chohyoOrderExlist(chohyoOrderExIndex).KamokuHyojiName, " ", ""), "　", "")
 
                                     Else
                                         '行区分：2(集計科目)の場合は集計科目項目テーブルの 集計表示名に置き換える
                                         cZaiBumonRengetsuOutputMeisaiRow.KamokuName = _
-                                        Replace(Replace(chohyoOrderExlist(zaikodataIndex).GokeiHyojiName, " ", ""), "　", "")
+                                        Replace(Replace(chohyoOrderExlist(chohyoOrderExIndex).GokeiHyojiName, " ", ""), "　", "")
 
                                     End If
 
-                                ElseIf chohyoOrderExlist(zaikodataIndex).NameKbn.Equals("1") Then
+                                ElseIf chohyoOrderExlist(chohyoOrderExIndex).NameKbn.Equals("1") Then
                                     '指定表示名_標準
 
                                     cZaiBumonRengetsuOutputMeisaiRow.KamokuName = _
-                                    Replace(Replace(chohyoOrderExlist(zaikodataIndex).ShiteiHyojiNameH, " ", ""), "　", "")
+                                    Replace(Replace(chohyoOrderExlist(chohyoOrderExIndex).ShiteiHyojiNameH, " ", ""), "　", "")
 
                                 End If
 
                                 '科目コード
-                                If chohyoOrderExlist(zaikodataIndex).GyoKbn.Equals("0") Then
+                                If chohyoOrderExlist(chohyoOrderExIndex).GyoKbn.Equals("0") Then
                                     If Not zaiBmGokeiZandakaCount Then
                                         cZaiBumonRengetsuOutputMeisaiRow.KamokuCode = _
-                                        chohyoOrderExlist(zaikodataIndex).KamokuCode.ToString
+                                        chohyoOrderExlist(chohyoOrderExIndex).KamokuCode.ToString
 
-                                    ElseIf chohyoOrderExlist(zaikodataIndex).CodeOutputKbn.Equals("0") Then
+                                    ElseIf chohyoOrderExlist(chohyoOrderExIndex).CodeOutputKbn.Equals("0") Then
                                         cZaiBumonRengetsuOutputMeisaiRow.KamokuCode = _
                                         "****"
                                     Else
                                         cZaiBumonRengetsuOutputMeisaiRow.KamokuCode = _
-                                        chohyoOrderExlist(zaikodataIndex).KamokuCode.ToString
+                                        chohyoOrderExlist(chohyoOrderExIndex).KamokuCode.ToString
                                     End If
 
                                 Else
@@ -3372,7 +3372,7 @@ Public Class ZaiBmRengetsuOutputCreateLogic
 
                                 End If
                                 '符号区分で判定する
-                                If chohyoOrderExlist(zaikodataIndex).SeifuKbn.Equals("M") Then
+                                If chohyoOrderExlist(chohyoOrderExIndex).SeifuKbn.Equals("M") Then
 
                                     If Not cZaiBumonRengetsuOutputMeisaiRow.IsKingaku1Null Then cZaiBumonRengetsuOutputMeisaiRow.Kingaku1 = cZaiBumonRengetsuOutputMeisaiRow.Kingaku1 * -1
 
@@ -3419,7 +3419,7 @@ Public Class ZaiBmRengetsuOutputCreateLogic
                                 End If
 
 
-                                cZaiBumonRengetsuOutputMeisaiRow.KasenKbn = CInt(chohyoOrderExlist(zaikodataIndex).KasenKbn)
+                                cZaiBumonRengetsuOutputMeisaiRow.KasenKbn = CInt(chohyoOrderExlist(chohyoOrderExIndex).KasenKbn)
 
                                 cZaiBumonRengetsuOutputMeisaiRow.AmikakeKbn = cZaiBumonRengetsuOutputMeisaiRow.KasenKbn
 
