@@ -30,8 +30,8 @@ Partial Public Class ZaiBmRengetsuOutputFormCreateLogic
                             As C_ZaiBumonGokeiKamokuYosanRow()
 
         Dim existenceData As Boolean
-        Dim retYamagataYosanDataRow As C_ZaiBumonGokeiKamokuYosanRow()
-        Dim yamagataYosanData As CZaiBumonGokeiKamokuYosanData = New CZaiBumonGokeiKamokuYosanData()
+        Dim retYosanDataRow As C_ZaiBumonGokeiKamokuYosanRow()
+        Dim bumonGokeiKamokuYosanDataObj As CZaiBumonGokeiKamokuYosanData = New CZaiBumonGokeiKamokuYosanData()
 
         existenceData = True
 
@@ -78,18 +78,18 @@ Partial Public Class ZaiBmRengetsuOutputFormCreateLogic
             ' nonzero; any other hyojiKingaku, or a tsukisu outside 1 to 13, drops it.
             If existenceData Then
 
-                Dim row = yamagataYosanData.C_ZaiBumonGokeiKamokuYosan.NewC_ZaiBumonGokeiKamokuYosanRow()
+                Dim row = bumonGokeiKamokuYosanDataObj.C_ZaiBumonGokeiKamokuYosan.NewC_ZaiBumonGokeiKamokuYosanRow()
                 ' The row added is the one this call returns.
                 row = CreateBumonGokeiKamokuYosanData(row, bumonGokeiKamokuYosanDataRow(i))
-                yamagataYosanData.C_ZaiBumonGokeiKamokuYosan.AddC_ZaiBumonGokeiKamokuYosanRow(row)
+                bumonGokeiKamokuYosanDataObj.C_ZaiBumonGokeiKamokuYosan.AddC_ZaiBumonGokeiKamokuYosanRow(row)
 
             End If
         Next
         ' Empty input gives an empty array.
-        retYamagataYosanDataRow = _
-        yamagataYosanData.C_ZaiBumonGokeiKamokuYosan.Select()
+        retYosanDataRow = _
+        bumonGokeiKamokuYosanDataObj.C_ZaiBumonGokeiKamokuYosan.Select()
 
-        Return retYamagataYosanDataRow
+        Return retYosanDataRow
 
     End Function
 
