@@ -61,7 +61,7 @@ Partial Public Class ZaiBmSonnekiOutputCreateLogic
         Dim dacBumon As New CmmFw2ZaiKomonsakiBumonInfoDac
         Dim cmmZaiKomonsakiBumonInfoData As CmmZaiKomonsakiBumonInfoData '回付部門内部コード取得のため追加
 
-        Dim kamokuInfoToreceData As ZaiGokeiKamokuData
+        Dim junUriageGokeiKamokuDs As ZaiGokeiKamokuData
         '説明文用売上高合計科目取得（卓連・一般）
         Dim uriageGokeiKamokuData As ZaiFwGokeiKamokuLogic
 
@@ -70,7 +70,7 @@ Partial Public Class ZaiBmSonnekiOutputCreateLogic
         Dim rangeKyotsuhiKamokuInternalIDList As New ArrayList
 
         '説明文用スタイル取得
-        Dim stringZbo As StringBuilder
+        Dim naibuIDcondition As StringBuilder
         '決算時事業年度(根っこbug-15630対応)
         Dim jigyoNendoData() As ZaiFw6JigyoNendoData
 
@@ -331,24 +331,24 @@ Partial Public Class ZaiBmSonnekiOutputCreateLogic
             uriageGokeiKamokuData = New ZaiFwGokeiKamokuLogic
             ' Industry class "2" takes its sales total account from "JunUriageKei", every
             ' other class from "JunUriage".
-            kamokuInfoToreceData = uriageGokeiKamokuData.GetGokeiKamokuDataByYosoShikibetsuID(userContext, "JunUriageKei")
+            junUriageGokeiKamokuDs = uriageGokeiKamokuData.GetGokeiKamokuDataByYosoShikibetsuID(userContext, "JunUriageKei")
 
         Else
             'ColumnHeaderが売上高 add start 2011/02/07
             uriageGokeiKamokuData = New ZaiFwGokeiKamokuLogic
-            kamokuInfoToreceData = uriageGokeiKamokuData.GetGokeiKamokuDataByYosoShikibetsuID(userContext, "JunUriage")
+            junUriageGokeiKamokuDs = uriageGokeiKamokuData.GetGokeiKamokuDataByYosoShikibetsuID(userContext, "JunUriage")
 
         End If
 
         '部門人数説明文
-        stringZbo = New StringBuilder
+        naibuIDcondition = New StringBuilder
 
         ' Builds a filter such as "GokeiNaibuID = 12" from the first sales total row; the
         ' builder stays empty when no data is returned.
-        If kamokuInfoToreceData IsNot Nothing Then
-            Dim drs() As ZaiGokeiKamokuData.M_ZaiGokeiKamokuRow = DirectCast(kamokuInfoToreceData.M_ZaiGokeiKamoku.Select(), ZaiGokeiKamokuData.M_ZaiGokeiKamokuRow())
-            stringZbo.Append("GokeiNaibuID = ")
-            stringZbo.Append(drs(0).GokeiNaibuID.ToString())
+        If junUriageGokeiKamokuDs IsNot Nothing Then
+            Dim drs() As ZaiGokeiKamokuData.M_ZaiGokeiKamokuRow = DirectCast(junUriageGokeiKamokuDs.M_ZaiGokeiKamoku.Select(), ZaiGokeiKamokuData.M_ZaiGokeiKamokuRow())
+            naibuIDcondition.Append("GokeiNaibuID = ")
+            naibuIDcondition.Append(drs(0).GokeiNaibuID.ToString())
         End If
 
         '【範囲共通費】のtoreceの合計科目内部コード追加
@@ -403,7 +403,7 @@ Partial Public Class ZaiBmSonnekiOutputCreateLogic
                                                      , GokeiKamokuYosanData _
                                                      , tsukisuData _
                                                      , rangeKyotsuhiKamokuInternalIDList _
-                                                     , stringZbo _
+                                                     , naibuIDcondition _
                                                      , BumonGokeiKamokuYosanData _
                                                      , True _
                                                      )
@@ -424,7 +424,7 @@ Partial Public Class ZaiBmSonnekiOutputCreateLogic
                                                     , GokeiKamokuYosanData _
                                                     , tsukisuData _
                                                     , rangeKyotsuhiKamokuInternalIDList _
-                                                    , stringZbo _
+                                                    , naibuIDcondition _
                                                     , BumonGokeiKamokuYosanData _
                                                     , False _
                                                     )
@@ -684,17 +684,17 @@ Partial Public Class ZaiBmSonnekiOutputCreateLogic
             sonnekiOutputResultData.ShutsuKingaku = 3
         End If
 
-        Dim breOutput As Boolean = False
+        Dim hasOutputData As Boolean = False
 
         ' OutputDataFlg is set only when at least one sheet still has a detail row after the
         ' zero rows were removed.
         For i As Integer = 0 To sonnekiOutputResultData.SonnekiOutputMeisaiDs.Length - 1
             Dim meisai() As CZaiBumonSonnekiOutputMeisaiData.C_ZaiBumonSonnekiOutputMeisaiRow = DirectCast(sonnekiOutputResultData.SonnekiOutputMeisaiDs(i).C_ZaiBumonSonnekiOutputMeisai.Select, CZaiBumonSonnekiOutputMeisaiData.C_ZaiBumonSonnekiOutputMeisaiRow())
             If meisai.Length <> 0 Then
-                breOutput = True
+                hasOutputData = True
             End If
         Next
-        If breOutput = True Then
+        If hasOutputData = True Then
             sonnekiOutputResultData.OutputDataFlg = True
         End If
 
