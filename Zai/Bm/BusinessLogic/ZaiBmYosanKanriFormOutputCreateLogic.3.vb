@@ -44,7 +44,7 @@ Partial Public Class ZaiBmYosanKanriFormOutputCreateLogic
         'フィルタ用文字列
         Dim sFilterString As String
         '符号
-        Dim dummyComputed As Decimal
+        Dim sign As Decimal
         '部門郡合計残高データテーブル
         Dim bumonGokeiZandakaDataX() As CZaiBumonGokeiZandakaData.C_ZaiBumonGokeiZandakaRow = Nothing
         ' The Y arrays hold rows selected for the current group. The X arrays hold what the
@@ -220,9 +220,9 @@ Partial Public Class ZaiBmYosanKanriFormOutputCreateLogic
                         ' A SeifuKbn of "M" flips the sign of every amount taken from balance
                         ' and budget data for this row. Ratios built from those amounts follow
                         ' that sign.
-                        dummyComputed = -1D
+                        sign = -1D
                     Else
-                        dummyComputed = 1D
+                        sign = 1D
                     End If
 
                     '部門予算管理科目別式集計表レコードの生成
@@ -360,7 +360,7 @@ Partial Public Class ZaiBmYosanKanriFormOutputCreateLogic
                     Else
                         ' The previous month's cumulative balance is read from the same
                         ' aggregated row. Example: tsukisu 5 reads month 4.
-                        bumonYosanKanriFormOutputMeisaiRow.ZengetsuRuikei = GetKingaku(tsukisu - 1, "Zandaka", bumonGokeiZandakaDataX(0)) * dummyComputed
+                        bumonYosanKanriFormOutputMeisaiRow.ZengetsuRuikei = GetKingaku(tsukisu - 1, "Zandaka", bumonGokeiZandakaDataX(0)) * sign
                     End If
                     '当月発生額(千円)
                     If bumonGokeiZandakaDataX Is Nothing Then
@@ -370,7 +370,7 @@ Partial Public Class ZaiBmYosanKanriFormOutputCreateLogic
                     Else
                         ' This month's activity, as opposed to the cumulative balance read
                         ' below.
-                        bumonYosanKanriFormOutputMeisaiRow.TogetsuHassei = GetKingaku(tsukisu, "HasseiGaku", bumonGokeiZandakaDataX(0)) * dummyComputed
+                        bumonYosanKanriFormOutputMeisaiRow.TogetsuHassei = GetKingaku(tsukisu, "HasseiGaku", bumonGokeiZandakaDataX(0)) * sign
                     End If
                     '当月累計(千円)
                     If bumonGokeiZandakaDataX Is Nothing Then
@@ -378,7 +378,7 @@ Partial Public Class ZaiBmYosanKanriFormOutputCreateLogic
                     ElseIf bumonGokeiZandakaDataX.Length = 0 Then
                         bumonYosanKanriFormOutputMeisaiRow.SetTogetsuRuikeiNull()
                     Else
-                        bumonYosanKanriFormOutputMeisaiRow.TogetsuRuikei = GetKingaku(tsukisu, "Zandaka", bumonGokeiZandakaDataX(0)) * dummyComputed
+                        bumonYosanKanriFormOutputMeisaiRow.TogetsuRuikei = GetKingaku(tsukisu, "Zandaka", bumonGokeiZandakaDataX(0)) * sign
                     End If
 
                     '売上割合(%)
@@ -447,7 +447,7 @@ Partial Public Class ZaiBmYosanKanriFormOutputCreateLogic
                         bumonYosanKanriFormOutputMeisaiRow.SetNenkanYosanNull()
                     Else
                         '年間予算
-                        bumonYosanKanriFormOutputMeisaiRow.NenkanYosan = bumonGokeiKamokuYosanDataX(0).NenYosanGaku * dummyComputed
+                        bumonYosanKanriFormOutputMeisaiRow.NenkanYosan = bumonGokeiKamokuYosanDataX(0).NenYosanGaku * sign
                     End If
                     '予算残高
                     bumonYosanKanriFormOutputMeisaiRow.YosanZandaka = bumonYosanKanriFormOutputMeisaiRow.NenkanYosan - bumonYosanKanriFormOutputMeisaiRow.TogetsuRuikei
@@ -481,10 +481,10 @@ Partial Public Class ZaiBmYosanKanriFormOutputCreateLogic
                             ' A company-wide total of zero gives a ratio of 0.
                             If GetKingakuK(tsukisu, "Zandaka", kamokuZandakaDataX(0)) <> 0 Then
                                 ' TogetsuRuikei already carries the sign, and multiplying by
-                                ' dummyComputed again gives s × s = 1. The ratio therefore
+                                ' sign again gives s × s = 1. The ratio therefore
                                 ' compares the department's unsigned balance with the
                                 ' company's balance, whatever SeifuKbn is.
-                                bumonYosanKanriFormOutputMeisaiRow.KaishaWariai = Math.RoundDown(bumonYosanKanriFormOutputMeisaiRow.TogetsuRuikei / GetKingakuK(tsukisu, "Zandaka", kamokuZandakaDataX(0)) * dummyComputed * 100, 2)
+                                bumonYosanKanriFormOutputMeisaiRow.KaishaWariai = Math.RoundDown(bumonYosanKanriFormOutputMeisaiRow.TogetsuRuikei / GetKingakuK(tsukisu, "Zandaka", kamokuZandakaDataX(0)) * sign * 100, 2)
                             Else
                                 bumonYosanKanriFormOutputMeisaiRow.KaishaWariai = 0
                             End If
@@ -496,7 +496,7 @@ Partial Public Class ZaiBmYosanKanriFormOutputCreateLogic
                             bumonYosanKanriFormOutputMeisaiRow.SetKaishaWariaiNull()
                         Else
                             If GetKingakuG(tsukisu, "Zandaka", gokeiKamokuZandakaDataX(0)) <> 0 Then
-                                bumonYosanKanriFormOutputMeisaiRow.KaishaWariai = Math.RoundDown(bumonYosanKanriFormOutputMeisaiRow.TogetsuRuikei / GetKingakuG(tsukisu, "Zandaka", gokeiKamokuZandakaDataX(0)) * dummyComputed * 100, 2)
+                                bumonYosanKanriFormOutputMeisaiRow.KaishaWariai = Math.RoundDown(bumonYosanKanriFormOutputMeisaiRow.TogetsuRuikei / GetKingakuG(tsukisu, "Zandaka", gokeiKamokuZandakaDataX(0)) * sign * 100, 2)
                             Else
                                 bumonYosanKanriFormOutputMeisaiRow.KaishaWariai = 0
                             End If
@@ -554,7 +554,7 @@ Partial Public Class ZaiBmYosanKanriFormOutputCreateLogic
                         If tsukisu < ChohyoNumber Then
                             ' The monthly budget is read only while tsukisu is below
                             ' ChohyoNumber. Past that point it is null.
-                            bumonYosanKanriFormOutputMeisaiRow.TogetsuYosan = GetKingakuY(tsukisu, "YosanGaku", bumonGokeiKamokuYosanDataX(0)) * dummyComputed
+                            bumonYosanKanriFormOutputMeisaiRow.TogetsuYosan = GetKingakuY(tsukisu, "YosanGaku", bumonGokeiKamokuYosanDataX(0)) * sign
                         Else
                             '2008/07/03　修正
                             bumonYosanKanriFormOutputMeisaiRow.SetTogetsuYosanNull()
@@ -708,7 +708,7 @@ Partial Public Class ZaiBmYosanKanriFormOutputCreateLogic
                                 ' The sub-row reads the allocated-cost columns
                                 ' (HaifuRuikeiGaku, HaifuHasseiGaku) from the same aggregated
                                 ' row the main line used. It takes the same sign.
-                                bumonYosanKanriFormOutputMeisaiRow.ZengetsuRuikei = GetKingaku(tsukisu - 1, "HaifuRuikeiGaku", bumonGokeiZandakaDataX(0)) * dummyComputed
+                                bumonYosanKanriFormOutputMeisaiRow.ZengetsuRuikei = GetKingaku(tsukisu - 1, "HaifuRuikeiGaku", bumonGokeiZandakaDataX(0)) * sign
                             End If
                             '当月発生額(千円)
                             If bumonGokeiZandakaDataX Is Nothing Then
@@ -716,7 +716,7 @@ Partial Public Class ZaiBmYosanKanriFormOutputCreateLogic
                             ElseIf bumonGokeiZandakaDataX.Length = 0 Then
                                 bumonYosanKanriFormOutputMeisaiRow.SetTogetsuHasseiNull()
                             Else
-                                bumonYosanKanriFormOutputMeisaiRow.TogetsuHassei = GetKingaku(tsukisu, "HaifuHasseiGaku", bumonGokeiZandakaDataX(0)) * dummyComputed
+                                bumonYosanKanriFormOutputMeisaiRow.TogetsuHassei = GetKingaku(tsukisu, "HaifuHasseiGaku", bumonGokeiZandakaDataX(0)) * sign
                             End If
                             '当月累計(千円)
                             If bumonGokeiZandakaDataX Is Nothing Then
@@ -724,7 +724,7 @@ Partial Public Class ZaiBmYosanKanriFormOutputCreateLogic
                             ElseIf bumonGokeiZandakaDataX.Length = 0 Then
                                 bumonYosanKanriFormOutputMeisaiRow.SetTogetsuRuikeiNull()
                             Else
-                                bumonYosanKanriFormOutputMeisaiRow.TogetsuRuikei = GetKingaku(tsukisu, "HaifuRuikeiGaku", bumonGokeiZandakaDataX(0)) * dummyComputed
+                                bumonYosanKanriFormOutputMeisaiRow.TogetsuRuikei = GetKingaku(tsukisu, "HaifuRuikeiGaku", bumonGokeiZandakaDataX(0)) * sign
                             End If
 
                             '売上割合(%)
