@@ -282,8 +282,8 @@ Public Class ZaiBmYosanKanriOutputCreateLogic
         '有効データ(行データ)が存在する時だくセット
         If sheetIndex > 0 Then
             'レター幅処理
-            Dim seikei As Integer = 0
-            Dim okoku As String
+            Dim edaban As Integer = 0
+            Dim kasenKbn As String
             Dim count2 As Integer
 
 
@@ -292,15 +292,15 @@ Public Class ZaiBmYosanKanriOutputCreateLogic
             For count = 0 To sheetIndex - 1
                 For count2 = 0 To yosanKanriMeisaiData(count).C_ZaiBumonYosanKanriOutputMeisai.Count - 2
 
-                    seikei = yosanKanriMeisaiData(count).C_ZaiBumonYosanKanriOutputMeisai(count2).Edaban
-                    okoku = yosanKanriMeisaiData(count).C_ZaiBumonYosanKanriOutputMeisai(count2).KasenKbn
+                    edaban = yosanKanriMeisaiData(count).C_ZaiBumonYosanKanriOutputMeisai(count2).Edaban
+                    kasenKbn = yosanKanriMeisaiData(count).C_ZaiBumonYosanKanriOutputMeisai(count2).KasenKbn
                     ' A higher Edaban on the next row means it is the allocation row under
                     ' this line. In that case this line's underline is cleared, so the setting
                     ' stays only on the allocation row. Otherwise, if the next row's KasenKbn
                     ' compares higher as a string, it is copied up to this row.
-                    If seikei < yosanKanriMeisaiData(count).C_ZaiBumonYosanKanriOutputMeisai(count2 + 1).Edaban Then
+                    If edaban < yosanKanriMeisaiData(count).C_ZaiBumonYosanKanriOutputMeisai(count2 + 1).Edaban Then
                         yosanKanriMeisaiData(count).C_ZaiBumonYosanKanriOutputMeisai(count2).SetKasenKbnNull()
-                    ElseIf okoku < yosanKanriMeisaiData(count).C_ZaiBumonYosanKanriOutputMeisai(count2 + 1).KasenKbn Then
+                    ElseIf kasenKbn < yosanKanriMeisaiData(count).C_ZaiBumonYosanKanriOutputMeisai(count2 + 1).KasenKbn Then
                         yosanKanriMeisaiData(count).C_ZaiBumonYosanKanriOutputMeisai(count2).KasenKbn = _
                             yosanKanriMeisaiData(count).C_ZaiBumonYosanKanriOutputMeisai(count2 + 1).KasenKbn
                     End If
