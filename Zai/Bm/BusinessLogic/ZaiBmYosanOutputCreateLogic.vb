@@ -89,7 +89,7 @@ Public Class ZaiBmYosanOutputCreateLogic
         Dim arrDr() As VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow
         Dim bumonRows() As DataRow
 
-        Dim yoyoRow As ZaiMsData.CZaiBumonGokeiKamokuYosanData.C_ZaiBumonGokeiKamokuYosanRow()
+        Dim bumonGokeiKamokuYosanRows As ZaiMsData.CZaiBumonGokeiKamokuYosanData.C_ZaiBumonGokeiKamokuYosanRow()
         Dim ymKbn As String
 
         '要素数
@@ -105,7 +105,7 @@ Public Class ZaiBmYosanOutputCreateLogic
 
         Dim ZaiOutputStyleDs As ZaiFwData.ZaiOutputStyleData
 
-        Dim features As CmmZaiKomonsakiBumonInfoData.M_CmmZaiKomonsakiBumonInfoRow
+        Dim bumonInfoRow As CmmZaiKomonsakiBumonInfoData.M_CmmZaiKomonsakiBumonInfoRow
         Dim i2 As Integer
 
         Dim YosanMeisaiRowArr() As CZaiBumonYosanMeisaiData.C_ZaiBumonYosanMeisaiRow
@@ -320,11 +320,11 @@ Public Class ZaiBmYosanOutputCreateLogic
 
             For i = 0 To cmmZaiKomonsakiBumonInfoDs.M_CmmZaiKomonsakiBumonInfo.Count - 1
 
-                features = DirectCast(bumonRows(i), ZaiFwData.CmmZaiKomonsakiBumonInfoData.M_CmmZaiKomonsakiBumonInfoRow)
+                bumonInfoRow = DirectCast(bumonRows(i), ZaiFwData.CmmZaiKomonsakiBumonInfoData.M_CmmZaiKomonsakiBumonInfoRow)
 
                 '部門合計科目予算データセットの取得
                 zaiBumonGokeiKamokuYosanDs = zaiMsYosanLogic.GetGokeiBumonYosanInfo(userContext _
-                                                                        , New Integer() {features.BumonNaibuID} _
+                                                                        , New Integer() {bumonInfoRow.BumonNaibuID} _
                                                                         , kiKbn)
 
                 'Copy処理
@@ -383,7 +383,7 @@ Public Class ZaiBmYosanOutputCreateLogic
                             ' KamokuKbn 0 and GyoKbn "2" lines for KamokuKbn 1. Any other
                             ' GyoKbn gets no KamokuKbn condition.
                             whereClouse = "GokeiNaibuID = " & zaiVChohyoOrderExCalRow.InyoKamokuNaibuID _
-                                          & " AND BumonNaibuID = " & features.BumonNaibuID
+                                          & " AND BumonNaibuID = " & bumonInfoRow.BumonNaibuID
                             If zaiVChohyoOrderExCalRow.GyoKbn = "0" Then
                                 ' A budget row whose yearly amount is 0 is never matched, even
                                 ' if some of its monthly amounts are not zero.
@@ -405,8 +405,8 @@ Public Class ZaiBmYosanOutputCreateLogic
                                                                         , VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow())(0) _
                                                                         , zaiBumonGokeiKamokuYosanRow _
                                                                         , kingakuTanni _
-                                                                        , features.BumonCode _
-                                                                        , features.BumonName)
+                                                                        , bumonInfoRow.BumonCode _
+                                                                        , bumonInfoRow.BumonName)
 
                                 If Not bumonYosanMeisaiRow Is Nothing Then
                                     '項付計取込後を追加
@@ -429,36 +429,36 @@ Public Class ZaiBmYosanOutputCreateLogic
                                 ' any other GyoKbn in the group are left in place untouched.
                                 If (arrDr(y).GyoKbn.Equals("0")) Then
                                     whereClause = "GokeiNaibuID = " & arrDr(y).InyoKamokuNaibuID _
-                                                    & " AND BumonNaibuID = " & features.BumonNaibuID _
+                                                    & " AND BumonNaibuID = " & bumonInfoRow.BumonNaibuID _
                                                     & " AND KamokuKbn = 0 AND NenYosanGaku <> 0"
 
-                                    Dim yoyoRoww As ZaiMsData.CZaiBumonGokeiKamokuYosanData.C_ZaiBumonGokeiKamokuYosanRow() = _
+                                    Dim yosanRow As ZaiMsData.CZaiBumonGokeiKamokuYosanData.C_ZaiBumonGokeiKamokuYosanRow() = _
                                                     DirectCast(zaiBumonGokeiKamokuYosanDs.C_ZaiBumonGokeiKamokuYosan, DataTable). _
                                                     Select(whereClause)
 
                                     'データが存在していれば
-                                    If 1 <= yoyoRoww.Length Then
+                                    If 1 <= yosanRow.Length Then
                                         ' Each source row is signed by its own
                                         ' KamokuTotalSeifuKbn before adding, so a group can
                                         ' mix rows added and subtracted. For example, 300000
                                         ' plus an "M" row of 100000 gives 200000.
                                         If (arrDr(y).KamokuTotalSeifuKbn.Equals("M")) Then
                                             '貸借金額（年度）
-                                            nenGakuYosanTemp(0) += (yoyoRoww(0).NenYosanGaku * -1)
+                                            nenGakuYosanTemp(0) += (yosanRow(0).NenYosanGaku * -1)
 
                                             '貸借金額（月次）
                                             For j = 1 To 12
                                                 ' Item returns an Object that may be DBNull, so each
                                                 ' month is read through NDec before being summed.
-                                                nenGakuYosanTemp(j) += (Framework.Library.NullReplace.NDec((yoyoRoww(0).Item("YosanGaku" & j))) * -1)
+                                                nenGakuYosanTemp(j) += (Framework.Library.NullReplace.NDec((yosanRow(0).Item("YosanGaku" & j))) * -1)
                                             Next
                                         Else
                                             '貸借金額（年度）
-                                            nenGakuYosanTemp(0) += yoyoRoww(0).NenYosanGaku
+                                            nenGakuYosanTemp(0) += yosanRow(0).NenYosanGaku
 
                                             '貸借金額（月次）
                                             For j = 1 To 12
-                                                nenGakuYosanTemp(j) += (Framework.Library.NullReplace.NDec((yoyoRoww(0).Item("YosanGaku" & j))))
+                                                nenGakuYosanTemp(j) += (Framework.Library.NullReplace.NDec((yosanRow(0).Item("YosanGaku" & j))))
                                             Next
                                         End If
                                     Else
@@ -483,23 +483,23 @@ Public Class ZaiBmYosanOutputCreateLogic
                             ' the sum built in nenGakuYosanTemp is not used.
                             If (arrDr.Length.Equals(1) AndAlso arrDr(0).GyoKbn.Equals("0")) Then
                                 whereClause = Nothing
-                                yoyoRow = Nothing
+                                bumonGokeiKamokuYosanRows = Nothing
 
                                 whereClause = "GokeiNaibuID = " & arrDr(0).InyoKamokuNaibuID _
-                                             & " AND BumonNaibuID = " & features.BumonNaibuID _
+                                             & " AND BumonNaibuID = " & bumonInfoRow.BumonNaibuID _
                                              & " AND KamokuKbn = 0 AND NenYosanGaku <> 0"
 
-                                yoyoRow = DirectCast(zaiBumonGokeiKamokuYosanDs.C_ZaiBumonGokeiKamokuYosan, DataTable) _
+                                bumonGokeiKamokuYosanRows = DirectCast(zaiBumonGokeiKamokuYosanDs.C_ZaiBumonGokeiKamokuYosan, DataTable) _
                                                     .Select(whereClause)
 
                                 bumonYosanMeisaiRow = SetYosanMeisaiData(userContext _
                                                                          , bumonYosanMeisaiRow _
                                                                          , bumonYosanHeaderRow _
                                                                          , arrDr(0) _
-                                                                         , yoyoRow _
+                                                                         , bumonGokeiKamokuYosanRows _
                                                                          , kingakuTanni _
-                                                                         , features.BumonCode _
-                                                                         , features.BumonName)
+                                                                         , bumonInfoRow.BumonCode _
+                                                                         , bumonInfoRow.BumonName)
 
                                 If Not bumonYosanMeisaiRow Is Nothing Then
                                     bumonYosanMeisaiDs.C_ZaiBumonYosanMeisai.AddC_ZaiBumonYosanMeisaiRow(bumonYosanMeisaiRow)
@@ -716,8 +716,8 @@ Public Class ZaiBmYosanOutputCreateLogic
                                     End If
 
 
-                                    bumonYosanMeisaiRow.BumonCode = features.BumonCode
-                                    bumonYosanMeisaiRow.BumonName = features.BumonName
+                                    bumonYosanMeisaiRow.BumonCode = bumonInfoRow.BumonCode
+                                    bumonYosanMeisaiRow.BumonName = bumonInfoRow.BumonName
 
 
                                     bumonYosanMeisaiRow.HyoKbn = arrDr(0).HyoKbn
@@ -769,10 +769,10 @@ Public Class ZaiBmYosanOutputCreateLogic
                                             ' BumonNaibuID only, with no KamokuKbn or
                                             ' NenYosanGaku condition. If no row matches,
                                             ' NKamokuCode stays unassigned.
-                                            yoyoRow = DirectCast(zaiBumonGokeiKamokuYosanDs.C_ZaiBumonGokeiKamokuYosan, DataTable). _
-                                                                Select("GokeiNaibuID = " & arrDr(0).InyoKamokuNaibuID & " And BumonNaibuID = " & features.BumonNaibuID)
-                                            If 0 < yoyoRow.Length Then
-                                                bumonYosanMeisaiRow.NKamokuCode = yoyoRow(0).GokeiCode
+                                            bumonGokeiKamokuYosanRows = DirectCast(zaiBumonGokeiKamokuYosanDs.C_ZaiBumonGokeiKamokuYosan, DataTable). _
+                                                                Select("GokeiNaibuID = " & arrDr(0).InyoKamokuNaibuID & " And BumonNaibuID = " & bumonInfoRow.BumonNaibuID)
+                                            If 0 < bumonGokeiKamokuYosanRows.Length Then
+                                                bumonYosanMeisaiRow.NKamokuCode = bumonGokeiKamokuYosanRows(0).GokeiCode
                                             End If
                                         Else
                                             ' When code output is off, the code column prints
@@ -813,10 +813,10 @@ Public Class ZaiBmYosanOutputCreateLogic
             Next
 
             '部門毎に、次の行の下線区分が大きい場合は引き継ぐ
-            For Each features In cmmZaiKomonsakiBumonInfoDs.M_CmmZaiKomonsakiBumonInfo
+            For Each bumonInfoRow In cmmZaiKomonsakiBumonInfoDs.M_CmmZaiKomonsakiBumonInfo
 
                 YosanMeisaiRowArr = DirectCast(bumonYosanMeisaiDs.C_ZaiBumonYosanMeisai, DataTable). _
-                    Select("BumonCode = " & "'" & features.BumonCode & "'")
+                    Select("BumonCode = " & "'" & bumonInfoRow.BumonCode & "'")
 
                 ' The loop runs to Length - 2 because each line is compared with its
                 ' successor. A department with zero or one detail line is left unchanged.
