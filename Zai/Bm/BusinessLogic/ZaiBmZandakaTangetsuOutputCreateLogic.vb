@@ -157,34 +157,34 @@ Public Class ZaiBmZandakaTangetsuOutputCreateLogic
         Next i
 
         '' 頭からforするのと小計などの処理の関係で最終行はチェックする必要がない
-        Dim startKotuf As String
+        Dim startBumonCode As String
 
-        ' startKotuf starts as the department code of the first detail row. Rows are grouped
+        ' startBumonCode starts as the department code of the first detail row. Rows are grouped
         ' by department in the order of bumonNaibuIdList. With no rows it stays unassigned,
         ' but then the loop below does not run.
         If Not bumonZandakaTangetsuMeisaiData.C_ZaiBumonZandakaTangetsuMeisai.Count = 0 Then
-            startKotuf = bumonZandakaTangetsuMeisaiData.C_ZaiBumonZandakaTangetsuMeisai(0).BumonCode
+            startBumonCode = bumonZandakaTangetsuMeisaiData.C_ZaiBumonZandakaTangetsuMeisai(0).BumonCode
         End If
 
         '' 最終行の小計貸借区分を上書きする処理
         Dim startKasenKbn As Integer
         ' The loop stops at Count - 2 because each row is compared with the row after it, and
         ' the last row has none. When the next row has a larger KasenKbn and the same
-        ' department as startKotuf, this row takes that value, so 0, 0, 2 becomes 0, 2, 2. The
+        ' department as startBumonCode, this row takes that value, so 0, 0, 2 becomes 0, 2, 2. The
         ' change never travels further up.
         For i As Integer = 0 To bumonZandakaTangetsuMeisaiData.C_ZaiBumonZandakaTangetsuMeisai.Count - 2
             startKasenKbn = bumonZandakaTangetsuMeisaiData.C_ZaiBumonZandakaTangetsuMeisai(i).KasenKbn
-            startKotuf = bumonZandakaTangetsuMeisaiData.C_ZaiBumonZandakaTangetsuMeisai(i).BumonCode
+            startBumonCode = bumonZandakaTangetsuMeisaiData.C_ZaiBumonZandakaTangetsuMeisai(i).BumonCode
 
-            ' startKotuf holds the department of the current row, so only a next row of the
+            ' startBumonCode holds the department of the current row, so only a next row of the
             ' same department passes its larger KasenKbn back.
             If startKasenKbn < bumonZandakaTangetsuMeisaiData.C_ZaiBumonZandakaTangetsuMeisai(i + 1).KasenKbn Then
-                If startKotuf = bumonZandakaTangetsuMeisaiData.C_ZaiBumonZandakaTangetsuMeisai(i + 1).BumonCode Then
+                If startBumonCode = bumonZandakaTangetsuMeisaiData.C_ZaiBumonZandakaTangetsuMeisai(i + 1).BumonCode Then
                     ' Only KasenKbn is overwritten here. AmikakeKbn was copied from KasenKbn
                     ' when the row was built and keeps that earlier value.
                     bumonZandakaTangetsuMeisaiData.C_ZaiBumonZandakaTangetsuMeisai(i).KasenKbn = bumonZandakaTangetsuMeisaiData.C_ZaiBumonZandakaTangetsuMeisai(i + 1).KasenKbn
                 Else
-                    startKotuf = bumonZandakaTangetsuMeisaiData.C_ZaiBumonZandakaTangetsuMeisai(i + 1).BumonCode
+                    startBumonCode = bumonZandakaTangetsuMeisaiData.C_ZaiBumonZandakaTangetsuMeisai(i + 1).BumonCode
                 End If
             End If
         Next i
