@@ -198,7 +198,7 @@ Public Class ZaiBmMotochoOutputEdit
                 report.Duplex(True)
             End If
 
-            Dim kintenOutputPage As Integer = 1
+            Dim duplexPage As Integer = 1
             Dim nowKamokuCode As Integer = 0
             Dim nowKamokuBunruiCode As String = String.Empty
 
@@ -214,12 +214,12 @@ Public Class ZaiBmMotochoOutputEdit
                         '科目が変わった場合、裏面に１枚出力する
                         If nowKamokuCode <> row.KamokuCode OrElse nowKamokuBunruiCode <> row.BunruiCode Then
                             ' A blank back page is inserted only when the previous account
-                            ' ended on a front page. kintenOutputPage counts pages within the
+                            ' ended on a front page. duplexPage counts pages within the
                             ' current account from 1, so an even value here means the last
                             ' page drawn was odd, on the front. nowKamokuCode 0 means no
                             ' account has been printed yet, so nothing is inserted before the
                             ' first page.
-                            If nowKamokuCode <> 0 AndAlso kintenOutputPage Mod 2 = 0 Then
+                            If nowKamokuCode <> 0 AndAlso duplexPage Mod 2 = 0 Then
                                 'フォームを開く
                                 report.FormOpen(localPaperSetting, True)
                                 ' The blank page shows only layer A, hides the voucher-number
@@ -232,7 +232,7 @@ Public Class ZaiBmMotochoOutputEdit
                                 report.Text("PageFooter", "　")
                                 report.FormClose()
                             End If
-                            kintenOutputPage = 1
+                            duplexPage = 1
                         End If
                         '出力先が画面の場合、両面印刷の時に両面白紙出力されるか確認し、両面白紙印刷する場合の時の処理　終了
                     End If
@@ -247,10 +247,10 @@ Public Class ZaiBmMotochoOutputEdit
 
                     Dim additionalLayer As String = String.Empty
                     If isOutputDebtorAmountIndex Then
-                        ' kintenOutputPage is the number of the page being drawn within the
+                        ' duplexPage is the number of the page being drawn within the
                         ' current account. Even pages are back sides, so in duplex they get
                         ' index layer R instead of K.
-                        If Me.reportData.isDuplex AndAlso kintenOutputPage Mod 2 = 0 Then
+                        If Me.reportData.isDuplex AndAlso duplexPage Mod 2 = 0 Then
                             additionalLayer = ",R"
                         Else
                             additionalLayer = ",K"
@@ -260,7 +260,7 @@ Public Class ZaiBmMotochoOutputEdit
                     report.LayerSet(localLayer & additionalLayer)
 
                     If ReportCommonInfo.Instance.OutputSyurui = OutputSyurui.Browser AndAlso Me.reportData.isDuplex = True _
-                        AndAlso kintenOutputPage Mod 2 = 0 Then
+                        AndAlso duplexPage Mod 2 = 0 Then
                         '出力先が画面の場合、集計表を両面印刷される時に現在のページが偶数 (2ページ目)なら、裏面の書式で集計表を出力する
                         report.SetLayerOffset(If(isFormA4, -10, -9), 0, Nothing, layerArry)
                         Me.DrawInfo(report, info, info.ClassName, layerArry(0), INVOICE_RITSU_FONT_SIZE, True)
@@ -279,7 +279,7 @@ Public Class ZaiBmMotochoOutputEdit
                     ' Incremented after the side is chosen, so after one page the value is 2.
                     ' The account-change check then sees an even value for an account that
                     ' ended on a front page.
-                    kintenOutputPage += 1
+                    duplexPage += 1
 
                     SetBoldAll(report)
 
@@ -498,7 +498,7 @@ Public Class ZaiBmMotochoOutputEdit
             ' The same blank back page is added here when it ended on a front page, so the
             ' output ends on a complete sheet.
             If ReportCommonInfo.Instance.OutputSyurui = OutputSyurui.Browser AndAlso Me.reportData.isDuplex = True _
-                AndAlso kintenOutputPage Mod 2 = 0 Then
+                AndAlso duplexPage Mod 2 = 0 Then
                 '出力先が画面の場合、両面印刷の時に両面白紙出力されるか確認し、両面白紙印刷する場合の時の処理　開始
 
                 'フォームを開く
