@@ -31,7 +31,7 @@ Partial Public Class frmZaiBmZandakaInput
         bumonKamokuZandakaData = New ZaiBumonKamokuZandakaData
 
         '①部門別科目残高取得
-        Dim blgc As ZaiBmZandakaInputBusinessLogicGW
+        Dim logicGW As ZaiBmZandakaInputBusinessLogicGW
 
         ' The check range is found by column name. If either name is missing, that index stays 0
         ' and the range shrinks to column 0 or runs from 0.
@@ -168,9 +168,9 @@ Partial Public Class frmZaiBmZandakaInput
             End If
         End If
 
-        blgc = New ZaiBmZandakaInputBusinessLogicGW
+        logicGW = New ZaiBmZandakaInputBusinessLogicGW
 
-        blgc.SetData(MyBase.UserContext, ResultData)
+        logicGW.SetData(MyBase.UserContext, ResultData)
 
         ' Reset to -1 after the save so the month isn't applied again on the next save.
         haifuKeisanSetTsukisu = -1
