@@ -95,7 +95,7 @@ Partial Public Class frmZaiBmZandakaInput
     Private Sub SetListComboBoxKikbn()
 
         Dim cboItem As GrapeCity.Win.Input.ComboItem
-        Dim daleKi As DateUtil
+        Dim dtUtil As DateUtil
         Dim arrJigyoNendoData() As ZaiFw6JigyoNendoData
         'ťĖčŚßčŚĻīśúą
         Dim frDayJ, toDayJ As JapaneseEra
@@ -108,15 +108,15 @@ Partial Public Class frmZaiBmZandakaInput
         Finally
             cLogic = Nothing
         End Try
-        daleKi = New DateUtil
+        dtUtil = New DateUtil
         ' The array is walked backwards, so its last element becomes item 0 and is selected by
         ' default below.
         For cnt As Integer = arrJigyoNendoData.Length - 1 To 0 Step -1
             If 1 <= arrJigyoNendoData(cnt).KiKbn AndAlso arrJigyoNendoData(cnt).KiKbn <= 3 Then
                 'ťĖčŚßčŚĻīśúą
-                frDayJ = daleKi.ToJapaneseEra(arrJigyoNendoData(cnt).FromJigyoNendo)
+                frDayJ = dtUtil.ToJapaneseEra(arrJigyoNendoData(cnt).FromJigyoNendo)
                 'ÁĶāšļÜŚĻīśúą
-                toDayJ = daleKi.ToJapaneseEra(arrJigyoNendoData(cnt).ToJigyoNendo)
+                toDayJ = dtUtil.ToJapaneseEra(arrJigyoNendoData(cnt).ToJigyoNendo)
 
                 cboItem = New GrapeCity.Win.Input.ComboItem()
                 ' Shows the period as "era year month day～era year month day" for its start
