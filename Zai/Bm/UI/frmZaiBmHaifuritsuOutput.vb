@@ -461,15 +461,15 @@ Public Class frmZaiBmHaifuritsuOutput
 
         Dim isResult As Boolean = True
 
-        Dim convKomonsakiIsNullOrEmpty As Boolean = False
-        Dim convMisyukinGroupIsNullOrEmpty As Boolean = False
+        Dim convFromBumonCodeIsNullOrEmpty As Boolean = False
+        Dim convToBumonCodeIsNullOrEmpty As Boolean = False
 
         ' （1）部門コードチェック処理
-        convKomonsakiIsNullOrEmpty = IsNullOrEmpty(uclFromBumonCode.Text)
-        convMisyukinGroupIsNullOrEmpty = IsNullOrEmpty(uclToBumonCode.Text)
+        convFromBumonCodeIsNullOrEmpty = IsNullOrEmpty(uclFromBumonCode.Text)
+        convToBumonCodeIsNullOrEmpty = IsNullOrEmpty(uclToBumonCode.Text)
         ' When exactly one end of the range is empty, the empty end is marked and focused and the
         ' print is cancelled.
-        If convKomonsakiIsNullOrEmpty AndAlso Not convMisyukinGroupIsNullOrEmpty Then
+        If convFromBumonCodeIsNullOrEmpty AndAlso Not convToBumonCodeIsNullOrEmpty Then
             uclFromBumonCode.SetError()
             ' エラーメッセージ表示 
             If UIUtil.ShowMessage(UserContext, "Zai_Err_BumonCode").Equals(DialogResult.OK) Then
@@ -477,7 +477,7 @@ Public Class frmZaiBmHaifuritsuOutput
                 uclFromBumonCode.Focus()
             End If
             Return False
-        ElseIf Not convKomonsakiIsNullOrEmpty AndAlso convMisyukinGroupIsNullOrEmpty Then
+        ElseIf Not convFromBumonCodeIsNullOrEmpty AndAlso convToBumonCodeIsNullOrEmpty Then
             uclToBumonCode.SetError()
             ' エラーメッセージ表示 
             If UIUtil.ShowMessage(UserContext, "Zai_Err_BumonCode").Equals(DialogResult.OK) Then
