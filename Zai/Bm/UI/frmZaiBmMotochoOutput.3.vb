@@ -303,11 +303,11 @@ Partial Public Class frmZaiBmMotochoOutput
 
         Try
             '画面起動
-            Using frow As New frmZaiFw2PrintStyleInput()
+            Using frm As New frmZaiFw2PrintStyleInput()
                 ' The Using block disposes the style dialog once it closes. After that, the radio
                 ' buttons, style name and duplex options are refreshed to match any style the user
                 ' picked.
-                FormController.Instance.ShowDialog(frow, Me, Nothing)
+                FormController.Instance.ShowDialog(frm, Me, Nothing)
             End Using
 
             SetRadioButtonEnabled(True)
@@ -358,110 +358,110 @@ Partial Public Class frmZaiBmMotochoOutput
                 TreeViewVisible = True
 
 
-                Dim mazpv As New ZaiGtMotochoData
+                Dim motochoData As New ZaiGtMotochoData
 
-                mazpv.KiKbn = KiKbn
-                mazpv.TsukiFrom = uclFromOutputMonth.Value
-                mazpv.TsukiTo = uclToOutputMonth.Value
+                motochoData.KiKbn = KiKbn
+                motochoData.TsukiFrom = uclFromOutputMonth.Value
+                motochoData.TsukiTo = uclToOutputMonth.Value
 
                 ' If neither closing-entry option is checked, KessanShiwakeKbn keeps its default
                 ' value.
                 If optKessanShiwake0.Checked Then
-                    mazpv.KessanShiwakeKbn = 0
+                    motochoData.KessanShiwakeKbn = 0
                 ElseIf optKessanShiwake1.Checked Then
-                    mazpv.KessanShiwakeKbn = 1
+                    motochoData.KessanShiwakeKbn = 1
                 End If
 
                 ' A department code made only of spaces is sent as String.Empty. A non-blank code
                 ' is sent untrimmed.
                 If Not uclFromBumonCode.Text.Trim.Equals(String.Empty) Then
-                    mazpv.JiBumonCodeFrom = uclFromBumonCode.Text
+                    motochoData.JiBumonCodeFrom = uclFromBumonCode.Text
                 Else
-                    mazpv.JiBumonCodeFrom = String.Empty
+                    motochoData.JiBumonCodeFrom = String.Empty
                 End If
 
                 If Not uclToBumonCode.Text.Trim.Equals(String.Empty) Then
-                    mazpv.JiBumonCodeTo = uclToBumonCode.Text
+                    motochoData.JiBumonCodeTo = uclToBumonCode.Text
                 Else
-                    mazpv.JiBumonCodeTo = String.Empty
+                    motochoData.JiBumonCodeTo = String.Empty
                 End If
 
                 '出力科目の指定区分を設定
                 If optOutputKamoku0.Checked Then
-                    mazpv.OutPutKamoku = 0
+                    motochoData.OutPutKamoku = 0
                 ElseIf optOutputKamoku1.Checked Then
-                    mazpv.OutPutKamoku = 1
+                    motochoData.OutPutKamoku = 1
                 ElseIf optOutputKamoku2.Checked Then
-                    mazpv.OutPutKamoku = 2
+                    motochoData.OutPutKamoku = 2
                 End If
 
                 ' The from/to account bounds are sent only when optOutputKamoku1 is selected.
                 ' Codes typed into the range boxes are otherwise ignored.
                 If uclFromKamokuCode.Text.Trim.Equals("") Or optOutputKamoku1.Checked = False Then
-                    mazpv.JiKamokuCodeFrom = Nothing
+                    motochoData.JiKamokuCodeFrom = Nothing
                 Else
-                    mazpv.JiKamokuCodeFrom = uclFromKamokuCode.Text.Trim
+                    motochoData.JiKamokuCodeFrom = uclFromKamokuCode.Text.Trim
                 End If
                 If uclToKamokuCode.Text.Trim.Equals("") Or optOutputKamoku1.Checked = False Then
-                    mazpv.JiKamokuCodeTo = Nothing
+                    motochoData.JiKamokuCodeTo = Nothing
                 Else
-                    mazpv.JiKamokuCodeTo = uclToKamokuCode.Text.Trim
+                    motochoData.JiKamokuCodeTo = uclToKamokuCode.Text.Trim
                 End If
                 ' The ten specified accounts are sent whatever output option is chosen. Blank
                 ' boxes become Nothing, and filled boxes are trimmed.
                 If uclKamokuCode1.Text.Trim.Equals("") Then
-                    mazpv.JiShiteiKamoku1 = Nothing
+                    motochoData.JiShiteiKamoku1 = Nothing
                 Else
-                    mazpv.JiShiteiKamoku1 = uclKamokuCode1.Text.Trim
+                    motochoData.JiShiteiKamoku1 = uclKamokuCode1.Text.Trim
                 End If
                 If uclKamokuCode2.Text.Trim.Equals("") Then
-                    mazpv.JiShiteiKamoku2 = Nothing
+                    motochoData.JiShiteiKamoku2 = Nothing
                 Else
-                    mazpv.JiShiteiKamoku2 = uclKamokuCode2.Text.Trim
+                    motochoData.JiShiteiKamoku2 = uclKamokuCode2.Text.Trim
                 End If
                 If uclKamokuCode3.Text.Trim.Equals("") Then
-                    mazpv.JiShiteiKamoku3 = Nothing
+                    motochoData.JiShiteiKamoku3 = Nothing
                 Else
-                    mazpv.JiShiteiKamoku3 = uclKamokuCode3.Text.Trim
+                    motochoData.JiShiteiKamoku3 = uclKamokuCode3.Text.Trim
                 End If
                 If uclKamokuCode4.Text.Trim.Equals("") Then
-                    mazpv.JiShiteiKamoku4 = Nothing
+                    motochoData.JiShiteiKamoku4 = Nothing
                 Else
-                    mazpv.JiShiteiKamoku4 = uclKamokuCode4.Text.Trim
+                    motochoData.JiShiteiKamoku4 = uclKamokuCode4.Text.Trim
                 End If
                 If uclKamokuCode5.Text.Trim.Equals("") Then
-                    mazpv.JiShiteiKamoku5 = Nothing
+                    motochoData.JiShiteiKamoku5 = Nothing
                 Else
-                    mazpv.JiShiteiKamoku5 = uclKamokuCode5.Text.Trim
+                    motochoData.JiShiteiKamoku5 = uclKamokuCode5.Text.Trim
                 End If
                 If uclKamokuCode6.Text.Trim.Equals("") Then
-                    mazpv.JiShiteiKamoku6 = Nothing
+                    motochoData.JiShiteiKamoku6 = Nothing
                 Else
-                    mazpv.JiShiteiKamoku6 = uclKamokuCode6.Text.Trim
+                    motochoData.JiShiteiKamoku6 = uclKamokuCode6.Text.Trim
                 End If
                 If uclKamokuCode7.Text.Trim.Equals("") Then
-                    mazpv.JiShiteiKamoku7 = Nothing
+                    motochoData.JiShiteiKamoku7 = Nothing
                 Else
-                    mazpv.JiShiteiKamoku7 = uclKamokuCode7.Text.Trim
+                    motochoData.JiShiteiKamoku7 = uclKamokuCode7.Text.Trim
                 End If
                 If uclKamokuCode8.Text.Trim.Equals("") Then
-                    mazpv.JiShiteiKamoku8 = Nothing
+                    motochoData.JiShiteiKamoku8 = Nothing
                 Else
-                    mazpv.JiShiteiKamoku8 = uclKamokuCode8.Text.Trim
+                    motochoData.JiShiteiKamoku8 = uclKamokuCode8.Text.Trim
                 End If
                 If uclKamokuCode9.Text.Trim.Equals("") Then
-                    mazpv.JiShiteiKamoku9 = Nothing
+                    motochoData.JiShiteiKamoku9 = Nothing
                 Else
-                    mazpv.JiShiteiKamoku9 = uclKamokuCode9.Text.Trim
+                    motochoData.JiShiteiKamoku9 = uclKamokuCode9.Text.Trim
                 End If
                 If uclKamokuCode10.Text.Trim.Equals("") Then
-                    mazpv.JiShiteiKamoku10 = Nothing
+                    motochoData.JiShiteiKamoku10 = Nothing
                 Else
-                    mazpv.JiShiteiKamoku10 = uclKamokuCode10.Text.Trim
+                    motochoData.JiShiteiKamoku10 = uclKamokuCode10.Text.Trim
                 End If
 
                 Dim reportdata As ZaiBmMotochoOutputResultData = _
-                    New ServiceGateway.ZaiBmMotochoOutputCreateLogicGW().CreateReportData(Me.UserContext, mazpv)
+                    New ServiceGateway.ZaiBmMotochoOutputCreateLogicGW().CreateReportData(Me.UserContext, motochoData)
 
                 '片面/両面印刷設定
                 If optAutoDuplex.Checked Then
