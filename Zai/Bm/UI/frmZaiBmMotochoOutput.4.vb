@@ -385,16 +385,16 @@ Partial Public Class frmZaiBmMotochoOutput
     Private Sub SetChohyoName()
 
         '帳票一覧行情報の作成・初期化
-        Dim mirp() As PrintShijiManualSettingInfo
+        Dim reports() As PrintShijiManualSettingInfo
         Dim rowCnt As Integer
 
-        Dim groupcode As String
+        Dim formName As String
 
         'アクティブな帳票一覧マスタデータの取得
         Dim dr As DataRow = reportListMaster.Tables(0).Rows(0)
 
         '帳票一覧キー値の作成
-        groupcode = String.Empty
+        formName = String.Empty
 
         '初期化
         rowCnt = 1
@@ -402,7 +402,7 @@ Partial Public Class frmZaiBmMotochoOutput
         '裏面を考慮して必要列を設定
         If "0".Equals(m_OutputStyle.M_ZaiOutputStyle(0).MotoPaperKbn) Then
             '「1．白紙」
-            groupcode = ChohyoNameHakushiA4
+            formName = ChohyoNameHakushiA4
             ' A back-side row is added only for paper kinds "0" and "2" (the blank A4 and B5
             ' forms) and only with the duplex license. Any other paper kind leaves an empty form
             ' name and a single row.
@@ -411,49 +411,49 @@ Partial Public Class frmZaiBmMotochoOutput
             End If
         ElseIf "1".Equals(m_OutputStyle.M_ZaiOutputStyle(0).MotoPaperKbn) Then
             '「2．定型」
-            groupcode = ChohyoNameTeikeiA4
+            formName = ChohyoNameTeikeiA4
         ElseIf "2".Equals(m_OutputStyle.M_ZaiOutputStyle(0).MotoPaperKbn) Then
             '「1．白紙両面」
-            groupcode = ChohyoNameHakushiB5
+            formName = ChohyoNameHakushiB5
             If Me.isEnableR03License Then
                 rowCnt = 2
             End If
         ElseIf "3".Equals(m_OutputStyle.M_ZaiOutputStyle(0).MotoPaperKbn) Then
             '「2．定型両面」
-            groupcode = ChohyoNameTeikeiB5
+            formName = ChohyoNameTeikeiB5
         End If
 
         '固定列を設定
-        ReDim mirp(rowCnt - 1)
-        ' rowCnt 1 gives mirp(0) only; rowCnt 2 gives mirp(0) and mirp(1). Both rows copy the same
+        ReDim reports(rowCnt - 1)
+        ' rowCnt 1 gives reports(0) only; rowCnt 2 gives reports(0) and reports(1). Both rows copy the same
         ' usage flags from the master row.
-        mirp(0) = New PrintShijiManualSettingInfo
-        mirp(0).ClassNameOmote = NStr(dr("ClassName1"))
-        mirp(0).FormName = groupcode
-        mirp(0).GroupCode = NStr(dr("GroupCode"))
-        mirp(0).TeishutsuUse = NBool(dr("Teishutsu"))
-        mirp(0).JumenUse = NBool(dr("Jumen"))
-        mirp(0).Etc1Use = NBool(dr("Etc1"))
-        mirp(0).Etc2Use = NBool(dr("Etc2"))
-        mirp(0).HikaeUse = NBool(dr("Hikae"))
-        mirp(0).JimushoHikaeUse = NBool(dr("JimushoHikae"))
+        reports(0) = New PrintShijiManualSettingInfo
+        reports(0).ClassNameOmote = NStr(dr("ClassName1"))
+        reports(0).FormName = formName
+        reports(0).GroupCode = NStr(dr("GroupCode"))
+        reports(0).TeishutsuUse = NBool(dr("Teishutsu"))
+        reports(0).JumenUse = NBool(dr("Jumen"))
+        reports(0).Etc1Use = NBool(dr("Etc1"))
+        reports(0).Etc2Use = NBool(dr("Etc2"))
+        reports(0).HikaeUse = NBool(dr("Hikae"))
+        reports(0).JimushoHikaeUse = NBool(dr("JimushoHikae"))
         If rowCnt = 2 Then
-            mirp(1) = New PrintShijiManualSettingInfo
+            reports(1) = New PrintShijiManualSettingInfo
             ' The back side is told apart from the front by the "_BackSide" suffix on the class
             ' name and "(裏面)" on the form name.
-            mirp(1).ClassNameOmote = NStr(dr("ClassName1")) & "_BackSide"
-            mirp(1).FormName = groupcode & "(裏面)"
-            mirp(1).GroupCode = NStr(dr("GroupCode"))
-            mirp(1).TeishutsuUse = NBool(dr("Teishutsu"))
-            mirp(1).JumenUse = NBool(dr("Jumen"))
-            mirp(1).Etc1Use = NBool(dr("Etc1"))
-            mirp(1).Etc2Use = NBool(dr("Etc2"))
-            mirp(1).HikaeUse = NBool(dr("Hikae"))
-            mirp(1).JimushoHikaeUse = NBool(dr("JimushoHikae"))
+            reports(1).ClassNameOmote = NStr(dr("ClassName1")) & "_BackSide"
+            reports(1).FormName = formName & "(裏面)"
+            reports(1).GroupCode = NStr(dr("GroupCode"))
+            reports(1).TeishutsuUse = NBool(dr("Teishutsu"))
+            reports(1).JumenUse = NBool(dr("Jumen"))
+            reports(1).Etc1Use = NBool(dr("Etc1"))
+            reports(1).Etc2Use = NBool(dr("Etc2"))
+            reports(1).HikaeUse = NBool(dr("Hikae"))
+            reports(1).JimushoHikaeUse = NBool(dr("JimushoHikae"))
         End If
 
         '帳票一覧に行を追加
-        GetReportList(mirp, True)
+        GetReportList(reports, True)
 
         If rowCnt = 2 Then
             ' This must run after GetReportList adds the rows. The back-side row stays in the list
