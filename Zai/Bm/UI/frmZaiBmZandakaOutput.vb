@@ -729,7 +729,7 @@ Public Class frmZaiBmZandakaOutput
     ''' <remarks></remarks>
     Private Sub SetComboBox()
         Dim fwtsukisuLbc As ZaiFwTsukisuCalcLogicGW = Nothing
-        Dim shimekribetcAryData As ZaiFw6JigyoNendoData()
+        Dim jigyoNendoAryData As ZaiFw6JigyoNendoData()
         Dim fromCalJapaneseEra As JapaneseEra
         Dim toCalJapnaeseEra As JapaneseEra
         Dim targetJigyoNendoName As String
@@ -742,21 +742,21 @@ Public Class frmZaiBmZandakaOutput
             fwtsukisuLbc = New ZaiFwTsukisuCalcLogicGW()
 
             '締分け別事業年度を取得
-            shimekribetcAryData = fwtsukisuLbc.GetJigyoNendo(Me.UserContext)
+            jigyoNendoAryData = fwtsukisuLbc.GetJigyoNendo(Me.UserContext)
 
             '期、前期、前前期の対象事業年度をコンボボックスに設定
-            For i As Int32 = (shimekribetcAryData.Length - 1) To 0 Step -1
+            For i As Int32 = (jigyoNendoAryData.Length - 1) To 0 Step -1
 
                 ' The loop runs from the last element back and keeps only KiKbn 1, 2 and 3. The F9
                 ' handler and SetKikbn read combo index 0, 1 and 2 as the current period, the
                 ' previous one and the one before that. That holds only when GetJigyoNendo lists
                 ' those periods in the reverse of that order.
-                If Toki.Equals(shimekribetcAryData(i).KiKbn) = True Or _
-                    Zenki.Equals(shimekribetcAryData(i).KiKbn) = True Or _
-                    Zenzenki.Equals(shimekribetcAryData(i).KiKbn) = True Then
+                If Toki.Equals(jigyoNendoAryData(i).KiKbn) = True Or _
+                    Zenki.Equals(jigyoNendoAryData(i).KiKbn) = True Or _
+                    Zenzenki.Equals(jigyoNendoAryData(i).KiKbn) = True Then
 
-                    fromCalJapaneseEra = dateUtil.ToJapaneseEra(shimekribetcAryData(i).FromJigyoNendo)
-                    toCalJapnaeseEra = dateUtil.ToJapaneseEra(shimekribetcAryData(i).ToJigyoNendo)
+                    fromCalJapaneseEra = dateUtil.ToJapaneseEra(jigyoNendoAryData(i).FromJigyoNendo)
+                    toCalJapnaeseEra = dateUtil.ToJapaneseEra(jigyoNendoAryData(i).ToJigyoNendo)
 
                     ' The period is shown as a start and end date, each as era, year, month and
                     ' day, joined by ～.
@@ -772,7 +772,7 @@ Public Class frmZaiBmZandakaOutput
 
                     ci = New GrapeCity.Win.ElTabelle.Editors.ComboItem()
 
-                    ci.Value = shimekribetcAryData(i).KiKbn
+                    ci.Value = jigyoNendoAryData(i).KiKbn
                     cboOutputMonthYear.Items.Add(targetJigyoNendoName)
                 End If
             Next
