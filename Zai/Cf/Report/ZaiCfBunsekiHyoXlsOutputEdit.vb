@@ -140,50 +140,50 @@ Public Class ZaiCfBunsekiHyoXlsOutputEdit
         Dim fromkeisan_GGG As String = NullReplace.NStr(CFBR.FromKeisanKikanGGG)
         Dim tokeisan_GGG As String = NullReplace.NStr(CFBR.ToKeisanKikanGGG)
 
-        Dim frmkkkND, frmkkkNM, frmkkkNY As String
-        Dim tokkkND, tokkkNM, tokkkNY As String
+        Dim fromkeisan_YY, fromkeisan_MM, fromkeisan_DD As String
+        Dim tokeisan_YY, tokeisan_MM, tokeisan_DD As String
 
         ' Each year, month and day part below 10 gets a leading space so dates line up from cell
         ' to cell. Year 1 is tested first and becomes 元 with no padding. For example, year 3,
         ' month 4, day 1 gives " 3年 4月 1日", and year 1, month 12, day 31 gives "元年12月31日".
         If CFBR.FromKeisanKikanYY = 1 Then
-            frmkkkND = GanNen
+            fromkeisan_YY = GanNen
         Else
             If CFBR.FromKeisanKikanYY < 10 Then
-                frmkkkND = " " & NullReplace.NStr(CFBR.FromKeisanKikanYY)
+                fromkeisan_YY = " " & NullReplace.NStr(CFBR.FromKeisanKikanYY)
             Else
-                frmkkkND = NullReplace.NStr(CFBR.FromKeisanKikanYY)
+                fromkeisan_YY = NullReplace.NStr(CFBR.FromKeisanKikanYY)
             End If
         End If
         If CFBR.FromKeisanKikanMM < 10 Then
-            frmkkkNM = " " & NullReplace.NStr(CFBR.FromKeisanKikanMM)
+            fromkeisan_MM = " " & NullReplace.NStr(CFBR.FromKeisanKikanMM)
         Else
-            frmkkkNM = NullReplace.NStr(CFBR.FromKeisanKikanMM)
+            fromkeisan_MM = NullReplace.NStr(CFBR.FromKeisanKikanMM)
         End If
         If CFBR.FromKeisanKikanDD < 10 Then
-            frmkkkNY = " " & NullReplace.NStr(CFBR.FromKeisanKikanDD)
+            fromkeisan_DD = " " & NullReplace.NStr(CFBR.FromKeisanKikanDD)
         Else
-            frmkkkNY = NullReplace.NStr(CFBR.FromKeisanKikanDD)
+            fromkeisan_DD = NullReplace.NStr(CFBR.FromKeisanKikanDD)
         End If
 
         If CFBR.ToKeisanKikanYY = 1 Then
-            tokkkND = GanNen
+            tokeisan_YY = GanNen
         Else
             If CFBR.ToKeisanKikanYY < 10 Then
-                tokkkND = " " & NullReplace.NStr(CFBR.ToKeisanKikanYY)
+                tokeisan_YY = " " & NullReplace.NStr(CFBR.ToKeisanKikanYY)
             Else
-                tokkkND = NullReplace.NStr(CFBR.ToKeisanKikanYY)
+                tokeisan_YY = NullReplace.NStr(CFBR.ToKeisanKikanYY)
             End If
         End If
         If CFBR.ToKeisanKikanMM < 10 Then
-            tokkkNM = " " & NullReplace.NStr(CFBR.ToKeisanKikanMM)
+            tokeisan_MM = " " & NullReplace.NStr(CFBR.ToKeisanKikanMM)
         Else
-            tokkkNM = NullReplace.NStr(CFBR.ToKeisanKikanMM)
+            tokeisan_MM = NullReplace.NStr(CFBR.ToKeisanKikanMM)
         End If
         If CFBR.ToKeisanKikanDD < 10 Then
-            tokkkNY = " " & NullReplace.NStr(CFBR.ToKeisanKikanDD)
+            tokeisan_DD = " " & NullReplace.NStr(CFBR.ToKeisanKikanDD)
         Else
-            tokkkNY = NullReplace.NStr(CFBR.ToKeisanKikanDD)
+            tokeisan_DD = NullReplace.NStr(CFBR.ToKeisanKikanDD)
         End If
 
         ' The text is 自, a space, the era text, year 年, month 月 and day 日, then a line feed, then
@@ -192,11 +192,11 @@ Public Class ZaiCfBunsekiHyoXlsOutputEdit
         userdate.Append(Ji)
         userdate.Append(" ")
         userdate.Append(fromkeisan_GGG)
-        userdate.Append(frmkkkND)
+        userdate.Append(fromkeisan_YY)
         userdate.Append(Nen)
-        userdate.Append(frmkkkNM)
+        userdate.Append(fromkeisan_MM)
         userdate.Append(Tuki)
-        userdate.Append(frmkkkNY)
+        userdate.Append(fromkeisan_DD)
         userdate.Append(Hi)
         ' Excel uses vbLf alone, not vbCrLf, as an in-cell line break. The two lines show as two
         ' lines only if the template cell wraps text.
@@ -204,11 +204,11 @@ Public Class ZaiCfBunsekiHyoXlsOutputEdit
         userdate.Append(Itaru)
         userdate.Append(" ")
         userdate.Append(tokeisan_GGG)
-        userdate.Append(tokkkND)
+        userdate.Append(tokeisan_YY)
         userdate.Append(Nen)
-        userdate.Append(tokkkNM)
+        userdate.Append(tokeisan_MM)
         userdate.Append(Tuki)
-        userdate.Append(tokkkNY)
+        userdate.Append(tokeisan_DD)
         userdate.Append(Hi)
         xlscre.Cell("AD3").Value = userdate.ToString
         ' The current-period text goes both to the header cell and to the current-period column
@@ -219,8 +219,8 @@ Public Class ZaiCfBunsekiHyoXlsOutputEdit
         Dim fromZenki_GGG As String = NullReplace.NStr(CFBR.FromZenkiKikanGGG)
         Dim toZenki_GGG As String = NullReplace.NStr(CFBR.ToZenkiKikanGGG)
 
-        Dim frmZKND, frmZKNM, frmZKNY As String
-        Dim toZKND, toZKNM, toZKNY As String
+        Dim fromZenki_YY, fromZenki_MM, fromZenki_DD As String
+        Dim toZenki_YY, toZenki_MM, toZenki_DD As String
 
 
         ' A from-year that NullReplace.NInt turns into 0 means there is no previous period. Its
@@ -230,43 +230,43 @@ Public Class ZaiCfBunsekiHyoXlsOutputEdit
             xlscre.Cell("N46").Value = ""
         Else
             If CFBR.FromZenkiKikanYY = 1 Then
-                frmZKND = GanNen
+                fromZenki_YY = GanNen
             Else
                 If CFBR.FromZenkiKikanYY < 10 Then
-                    frmZKND = " " & NullReplace.NStr(CFBR.FromZenkiKikanYY)
+                    fromZenki_YY = " " & NullReplace.NStr(CFBR.FromZenkiKikanYY)
                 Else
-                    frmZKND = NullReplace.NStr(CFBR.FromZenkiKikanYY)
+                    fromZenki_YY = NullReplace.NStr(CFBR.FromZenkiKikanYY)
                 End If
             End If
             If CFBR.FromZenkiKikanMM < 10 Then
-                frmZKNM = " " & NullReplace.NStr(CFBR.FromZenkiKikanMM)
+                fromZenki_MM = " " & NullReplace.NStr(CFBR.FromZenkiKikanMM)
             Else
-                frmZKNM = NullReplace.NStr(CFBR.FromZenkiKikanMM)
+                fromZenki_MM = NullReplace.NStr(CFBR.FromZenkiKikanMM)
             End If
             If CFBR.FromZenkiKikanDD < 10 Then
-                frmZKNY = " " & NullReplace.NStr(CFBR.FromZenkiKikanDD)
+                fromZenki_DD = " " & NullReplace.NStr(CFBR.FromZenkiKikanDD)
             Else
-                frmZKNY = NullReplace.NStr(CFBR.FromZenkiKikanDD)
+                fromZenki_DD = NullReplace.NStr(CFBR.FromZenkiKikanDD)
             End If
 
             If CFBR.ToZenkiKikanYY = 1 Then
-                toZKND = GanNen
+                toZenki_YY = GanNen
             Else
                 If CFBR.ToZenkiKikanYY < 10 Then
-                    toZKND = " " & NullReplace.NStr(CFBR.ToZenkiKikanYY)
+                    toZenki_YY = " " & NullReplace.NStr(CFBR.ToZenkiKikanYY)
                 Else
-                    toZKND = NullReplace.NStr(CFBR.ToZenkiKikanYY)
+                    toZenki_YY = NullReplace.NStr(CFBR.ToZenkiKikanYY)
                 End If
             End If
             If CFBR.ToZenkiKikanMM < 10 Then
-                toZKNM = " " & NullReplace.NStr(CFBR.ToZenkiKikanMM)
+                toZenki_MM = " " & NullReplace.NStr(CFBR.ToZenkiKikanMM)
             Else
-                toZKNM = NullReplace.NStr(CFBR.ToZenkiKikanMM)
+                toZenki_MM = NullReplace.NStr(CFBR.ToZenkiKikanMM)
             End If
             If CFBR.ToZenkiKikanDD < 10 Then
-                toZKNY = " " & NullReplace.NStr(CFBR.ToZenkiKikanDD)
+                toZenki_DD = " " & NullReplace.NStr(CFBR.ToZenkiKikanDD)
             Else
-                toZKNY = NullReplace.NStr(CFBR.ToZenkiKikanDD)
+                toZenki_DD = NullReplace.NStr(CFBR.ToZenkiKikanDD)
             End If
 
 
@@ -274,21 +274,21 @@ Public Class ZaiCfBunsekiHyoXlsOutputEdit
             Zenkidate.Append(Ji)
             Zenkidate.Append(" ")
             Zenkidate.Append(fromZenki_GGG)
-            Zenkidate.Append(frmZKND)
+            Zenkidate.Append(fromZenki_YY)
             Zenkidate.Append(Nen)
-            Zenkidate.Append(frmZKNM)
+            Zenkidate.Append(fromZenki_MM)
             Zenkidate.Append(Tuki)
-            Zenkidate.Append(frmZKNY)
+            Zenkidate.Append(fromZenki_DD)
             Zenkidate.Append(Hi)
             Zenkidate.Append(vbLf)
             Zenkidate.Append(Itaru)
             Zenkidate.Append(" ")
             Zenkidate.Append(toZenki_GGG)
-            Zenkidate.Append(toZKND)
+            Zenkidate.Append(toZenki_YY)
             Zenkidate.Append(Nen)
-            Zenkidate.Append(toZKNM)
+            Zenkidate.Append(toZenki_MM)
             Zenkidate.Append(Tuki)
-            Zenkidate.Append(toZKNY)
+            Zenkidate.Append(toZenki_DD)
             Zenkidate.Append(Hi)
             xlscre.Cell("N46").Value = Zenkidate.ToString
 
@@ -298,8 +298,8 @@ Public Class ZaiCfBunsekiHyoXlsOutputEdit
         Dim fromZZenki_GGG As String = NullReplace.NStr(CFBR.FromZenzenkiKikanGGG)
         Dim toZZenki_GGG As String = NullReplace.NStr(CFBR.ToZenzenkiKikanGGG)
 
-        Dim frmZZKND, frmZZKNM, frmZZKNY As String
-        Dim toZZKND, toZZKNM, toZZKNY As String
+        Dim fromZZenki_YY, fromZZenki_MM, fromZZenki_DD As String
+        Dim toZZenki_YY, toZZenki_MM, toZZenki_DD As String
 
         ' The same rule applies to the period before the previous one, whose heading is F46.
         If (NullReplace.NInt(CFBR.FromZenzenkiKikanYY) = 0) Then
@@ -307,43 +307,43 @@ Public Class ZaiCfBunsekiHyoXlsOutputEdit
 
         Else
             If CFBR.FromZenzenkiKikanYY = 1 Then
-                frmZZKND = GanNen
+                fromZZenki_YY = GanNen
             Else
                 If CFBR.FromZenzenkiKikanYY < 10 Then
-                    frmZZKND = " " & NullReplace.NStr(CFBR.FromZenzenkiKikanYY)
+                    fromZZenki_YY = " " & NullReplace.NStr(CFBR.FromZenzenkiKikanYY)
                 Else
-                    frmZZKND = NullReplace.NStr(CFBR.FromZenzenkiKikanYY)
+                    fromZZenki_YY = NullReplace.NStr(CFBR.FromZenzenkiKikanYY)
                 End If
             End If
             If CFBR.FromZenzenkiKikanMM < 10 Then
-                frmZZKNM = " " & NullReplace.NStr(CFBR.FromZenzenkiKikanMM)
+                fromZZenki_MM = " " & NullReplace.NStr(CFBR.FromZenzenkiKikanMM)
             Else
-                frmZZKNM = NullReplace.NStr(CFBR.FromZenzenkiKikanMM)
+                fromZZenki_MM = NullReplace.NStr(CFBR.FromZenzenkiKikanMM)
             End If
             If CFBR.FromZenzenkiKikanDD < 10 Then
-                frmZZKNY = " " & NullReplace.NStr(CFBR.FromZenzenkiKikanDD)
+                fromZZenki_DD = " " & NullReplace.NStr(CFBR.FromZenzenkiKikanDD)
             Else
-                frmZZKNY = NullReplace.NStr(CFBR.FromZenzenkiKikanDD)
+                fromZZenki_DD = NullReplace.NStr(CFBR.FromZenzenkiKikanDD)
             End If
 
             If CFBR.ToZenzenkiKikanYY = 1 Then
-                toZZKND = GanNen
+                toZZenki_YY = GanNen
             Else
                 If CFBR.ToZenzenkiKikanYY < 10 Then
-                    toZZKND = " " & NullReplace.NStr(CFBR.ToZenzenkiKikanYY)
+                    toZZenki_YY = " " & NullReplace.NStr(CFBR.ToZenzenkiKikanYY)
                 Else
-                    toZZKND = NullReplace.NStr(CFBR.ToZenzenkiKikanYY)
+                    toZZenki_YY = NullReplace.NStr(CFBR.ToZenzenkiKikanYY)
                 End If
             End If
             If CFBR.ToZenzenkiKikanMM < 10 Then
-                toZZKNM = " " & NullReplace.NStr(CFBR.ToZenzenkiKikanMM)
+                toZZenki_MM = " " & NullReplace.NStr(CFBR.ToZenzenkiKikanMM)
             Else
-                toZZKNM = NullReplace.NStr(CFBR.ToZenzenkiKikanMM)
+                toZZenki_MM = NullReplace.NStr(CFBR.ToZenzenkiKikanMM)
             End If
             If CFBR.ToZenzenkiKikanDD < 10 Then
-                toZZKNY = " " & NullReplace.NStr(CFBR.ToZenzenkiKikanDD)
+                toZZenki_DD = " " & NullReplace.NStr(CFBR.ToZenzenkiKikanDD)
             Else
-                toZZKNY = NullReplace.NStr(CFBR.ToZenzenkiKikanDD)
+                toZZenki_DD = NullReplace.NStr(CFBR.ToZenzenkiKikanDD)
             End If
 
 
@@ -351,21 +351,21 @@ Public Class ZaiCfBunsekiHyoXlsOutputEdit
             ZZenkidate.Append(Ji)
             ZZenkidate.Append(" ")
             ZZenkidate.Append(fromZZenki_GGG)
-            ZZenkidate.Append(frmZZKND)
+            ZZenkidate.Append(fromZZenki_YY)
             ZZenkidate.Append(Nen)
-            ZZenkidate.Append(frmZZKNM)
+            ZZenkidate.Append(fromZZenki_MM)
             ZZenkidate.Append(Tuki)
-            ZZenkidate.Append(frmZZKNY)
+            ZZenkidate.Append(fromZZenki_DD)
             ZZenkidate.Append(Hi)
             ZZenkidate.Append(vbLf)
             ZZenkidate.Append(Itaru)
             ZZenkidate.Append(" ")
             ZZenkidate.Append(toZZenki_GGG)
-            ZZenkidate.Append(toZZKND)
+            ZZenkidate.Append(toZZenki_YY)
             ZZenkidate.Append(Nen)
-            ZZenkidate.Append(toZZKNM)
+            ZZenkidate.Append(toZZenki_MM)
             ZZenkidate.Append(Tuki)
-            ZZenkidate.Append(toZZKNY)
+            ZZenkidate.Append(toZZenki_DD)
             ZZenkidate.Append(Hi)
             xlscre.Cell("F46").Value = ZZenkidate.ToString
 
@@ -548,48 +548,48 @@ Public Class ZaiCfBunsekiHyoXlsOutputEdit
         Dim fromkeisan_GGG As String = NullReplace.NStr(CFBR.FromKeisanKikanGGG)
         Dim tokeisan_GGG As String = NullReplace.NStr(CFBR.ToKeisanKikanGGG)
 
-        Dim frmkkkND, frmkkkNM, frmkkkNY As String
-        Dim tokkkND, tokkkNM, tokkkNY As String
+        Dim fromkeisan_YY, fromkeisan_MM, fromkeisan_DD As String
+        Dim tokeisan_YY, tokeisan_MM, tokeisan_DD As String
 
         ' The era-date padding is the same as in SetBunsekiHyo, and must be kept in step with it.
         If CFBR.FromKeisanKikanYY = 1 Then
-            frmkkkND = GanNen
+            fromkeisan_YY = GanNen
         Else
             If CFBR.FromKeisanKikanYY < 10 Then
-                frmkkkND = " " & NullReplace.NStr(CFBR.FromKeisanKikanYY)
+                fromkeisan_YY = " " & NullReplace.NStr(CFBR.FromKeisanKikanYY)
             Else
-                frmkkkND = NullReplace.NStr(CFBR.FromKeisanKikanYY)
+                fromkeisan_YY = NullReplace.NStr(CFBR.FromKeisanKikanYY)
             End If
         End If
         If CFBR.FromKeisanKikanMM < 10 Then
-            frmkkkNM = " " & NullReplace.NStr(CFBR.FromKeisanKikanMM)
+            fromkeisan_MM = " " & NullReplace.NStr(CFBR.FromKeisanKikanMM)
         Else
-            frmkkkNM = NullReplace.NStr(CFBR.FromKeisanKikanMM)
+            fromkeisan_MM = NullReplace.NStr(CFBR.FromKeisanKikanMM)
         End If
         If CFBR.FromKeisanKikanDD < 10 Then
-            frmkkkNY = " " & NullReplace.NStr(CFBR.FromKeisanKikanDD)
+            fromkeisan_DD = " " & NullReplace.NStr(CFBR.FromKeisanKikanDD)
         Else
-            frmkkkNY = NullReplace.NStr(CFBR.FromKeisanKikanDD)
+            fromkeisan_DD = NullReplace.NStr(CFBR.FromKeisanKikanDD)
         End If
 
         If CFBR.ToKeisanKikanYY = 1 Then
-            tokkkND = GanNen
+            tokeisan_YY = GanNen
         Else
             If CFBR.ToKeisanKikanYY < 10 Then
-                tokkkND = " " & NullReplace.NStr(CFBR.ToKeisanKikanYY)
+                tokeisan_YY = " " & NullReplace.NStr(CFBR.ToKeisanKikanYY)
             Else
-                tokkkND = NullReplace.NStr(CFBR.ToKeisanKikanYY)
+                tokeisan_YY = NullReplace.NStr(CFBR.ToKeisanKikanYY)
             End If
         End If
         If CFBR.ToKeisanKikanMM < 10 Then
-            tokkkNM = " " & NullReplace.NStr(CFBR.ToKeisanKikanMM)
+            tokeisan_MM = " " & NullReplace.NStr(CFBR.ToKeisanKikanMM)
         Else
-            tokkkNM = NullReplace.NStr(CFBR.ToKeisanKikanMM)
+            tokeisan_MM = NullReplace.NStr(CFBR.ToKeisanKikanMM)
         End If
         If CFBR.ToKeisanKikanDD < 10 Then
-            tokkkNY = " " & NullReplace.NStr(CFBR.ToKeisanKikanDD)
+            tokeisan_DD = " " & NullReplace.NStr(CFBR.ToKeisanKikanDD)
         Else
-            tokkkNY = NullReplace.NStr(CFBR.ToKeisanKikanDD)
+            tokeisan_DD = NullReplace.NStr(CFBR.ToKeisanKikanDD)
         End If
 
 
@@ -597,21 +597,21 @@ Public Class ZaiCfBunsekiHyoXlsOutputEdit
         userdate.Append(Ji)
         userdate.Append(" ")
         userdate.Append(fromkeisan_GGG)
-        userdate.Append(frmkkkND)
+        userdate.Append(fromkeisan_YY)
         userdate.Append(Nen)
-        userdate.Append(frmkkkNM)
+        userdate.Append(fromkeisan_MM)
         userdate.Append(Tuki)
-        userdate.Append(frmkkkNY)
+        userdate.Append(fromkeisan_DD)
         userdate.Append(Hi)
         userdate.Append(vbLf)
         userdate.Append(Itaru)
         userdate.Append(" ")
         userdate.Append(tokeisan_GGG)
-        userdate.Append(tokkkND)
+        userdate.Append(tokeisan_YY)
         userdate.Append(Nen)
-        userdate.Append(tokkkNM)
+        userdate.Append(tokeisan_MM)
         userdate.Append(Tuki)
-        userdate.Append(tokkkNY)
+        userdate.Append(tokeisan_DD)
         userdate.Append(Hi)
         ' H2 is the header, and F33 heads the current-period column.
         xlscre.Cell("H2").Value = userdate.ToString
@@ -622,8 +622,8 @@ Public Class ZaiCfBunsekiHyoXlsOutputEdit
         Dim fromZZenki_GGG As String = NullReplace.NStr(CFBR.FromZenzenkiKikanGGG)
         Dim toZZenki_GGG As String = NullReplace.NStr(CFBR.ToZenzenkiKikanGGG)
 
-        Dim frmZZKND, frmZZKNM, frmZZKNY As String
-        Dim toZZKND, toZZKNM, toZZKNY As String
+        Dim fromZZenki_YY, fromZZenki_MM, fromZZenki_DD As String
+        Dim toZZenki_YY, toZZenki_MM, toZZenki_DD As String
 
         ' The same zero-year rule as in SetBunsekiHyo applies. The heading in C33 is blanked, but
         ' the C column amounts below are still written.
@@ -632,43 +632,43 @@ Public Class ZaiCfBunsekiHyoXlsOutputEdit
 
         Else
             If CFBR.FromZenzenkiKikanYY = 1 Then
-                frmZZKND = GanNen
+                fromZZenki_YY = GanNen
             Else
                 If CFBR.FromZenzenkiKikanYY < 10 Then
-                    frmZZKND = " " & NullReplace.NStr(CFBR.FromZenzenkiKikanYY)
+                    fromZZenki_YY = " " & NullReplace.NStr(CFBR.FromZenzenkiKikanYY)
                 Else
-                    frmZZKND = NullReplace.NStr(CFBR.FromZenzenkiKikanYY)
+                    fromZZenki_YY = NullReplace.NStr(CFBR.FromZenzenkiKikanYY)
                 End If
             End If
             If CFBR.FromZenzenkiKikanMM < 10 Then
-                frmZZKNM = " " & NullReplace.NStr(CFBR.FromZenzenkiKikanMM)
+                fromZZenki_MM = " " & NullReplace.NStr(CFBR.FromZenzenkiKikanMM)
             Else
-                frmZZKNM = NullReplace.NStr(CFBR.FromZenzenkiKikanMM)
+                fromZZenki_MM = NullReplace.NStr(CFBR.FromZenzenkiKikanMM)
             End If
             If CFBR.FromZenzenkiKikanDD < 10 Then
-                frmZZKNY = " " & NullReplace.NStr(CFBR.FromZenzenkiKikanDD)
+                fromZZenki_DD = " " & NullReplace.NStr(CFBR.FromZenzenkiKikanDD)
             Else
-                frmZZKNY = NullReplace.NStr(CFBR.FromZenzenkiKikanDD)
+                fromZZenki_DD = NullReplace.NStr(CFBR.FromZenzenkiKikanDD)
             End If
 
             If CFBR.ToZenzenkiKikanYY = 1 Then
-                toZZKND = GanNen
+                toZZenki_YY = GanNen
             Else
                 If CFBR.ToZenzenkiKikanYY < 10 Then
-                    toZZKND = " " & NullReplace.NStr(CFBR.ToZenzenkiKikanYY)
+                    toZZenki_YY = " " & NullReplace.NStr(CFBR.ToZenzenkiKikanYY)
                 Else
-                    toZZKND = NullReplace.NStr(CFBR.ToZenzenkiKikanYY)
+                    toZZenki_YY = NullReplace.NStr(CFBR.ToZenzenkiKikanYY)
                 End If
             End If
             If CFBR.ToZenzenkiKikanMM < 10 Then
-                toZZKNM = " " & NullReplace.NStr(CFBR.ToZenzenkiKikanMM)
+                toZZenki_MM = " " & NullReplace.NStr(CFBR.ToZenzenkiKikanMM)
             Else
-                toZZKNM = NullReplace.NStr(CFBR.ToZenzenkiKikanMM)
+                toZZenki_MM = NullReplace.NStr(CFBR.ToZenzenkiKikanMM)
             End If
             If CFBR.ToZenzenkiKikanDD < 10 Then
-                toZZKNY = " " & NullReplace.NStr(CFBR.ToZenzenkiKikanDD)
+                toZZenki_DD = " " & NullReplace.NStr(CFBR.ToZenzenkiKikanDD)
             Else
-                toZZKNY = NullReplace.NStr(CFBR.ToZenzenkiKikanDD)
+                toZZenki_DD = NullReplace.NStr(CFBR.ToZenzenkiKikanDD)
             End If
 
 
@@ -676,21 +676,21 @@ Public Class ZaiCfBunsekiHyoXlsOutputEdit
             ZZenkidate.Append(Ji)
             ZZenkidate.Append(" ")
             ZZenkidate.Append(fromZZenki_GGG)
-            ZZenkidate.Append(frmZZKND)
+            ZZenkidate.Append(fromZZenki_YY)
             ZZenkidate.Append(Nen)
-            ZZenkidate.Append(frmZZKNM)
+            ZZenkidate.Append(fromZZenki_MM)
             ZZenkidate.Append(Tuki)
-            ZZenkidate.Append(frmZZKNY)
+            ZZenkidate.Append(fromZZenki_DD)
             ZZenkidate.Append(Hi)
             ZZenkidate.Append(vbLf)
             ZZenkidate.Append(Itaru)
             ZZenkidate.Append(" ")
             ZZenkidate.Append(toZZenki_GGG)
-            ZZenkidate.Append(toZZKND)
+            ZZenkidate.Append(toZZenki_YY)
             ZZenkidate.Append(Nen)
-            ZZenkidate.Append(toZZKNM)
+            ZZenkidate.Append(toZZenki_MM)
             ZZenkidate.Append(Tuki)
-            ZZenkidate.Append(toZZKNY)
+            ZZenkidate.Append(toZZenki_DD)
             ZZenkidate.Append(Hi)
             xlscre.Cell("C33").Value = ZZenkidate.ToString
 
@@ -713,8 +713,8 @@ Public Class ZaiCfBunsekiHyoXlsOutputEdit
         Dim fromZenki_GGG As String = NullReplace.NStr(CFBR.FromZenkiKikanGGG)
         Dim toZenki_GGG As String = NullReplace.NStr(CFBR.ToZenkiKikanGGG)
 
-        Dim frmZKND, frmZKNM, frmZKNY As String
-        Dim toZKND, toZKNM, toZKNY As String
+        Dim fromZenki_YY, fromZenki_MM, fromZenki_DD As String
+        Dim toZenki_YY, toZenki_MM, toZenki_DD As String
 
 
         ' Column D is the previous period, and it follows the same blanking rule.
@@ -722,43 +722,43 @@ Public Class ZaiCfBunsekiHyoXlsOutputEdit
             xlscre.Cell("D33").Value = ""
         Else
             If CFBR.FromZenkiKikanYY = 1 Then
-                frmZKND = GanNen
+                fromZenki_YY = GanNen
             Else
                 If CFBR.FromZenkiKikanYY < 10 Then
-                    frmZKND = " " & NullReplace.NStr(CFBR.FromZenkiKikanYY)
+                    fromZenki_YY = " " & NullReplace.NStr(CFBR.FromZenkiKikanYY)
                 Else
-                    frmZKND = NullReplace.NStr(CFBR.FromZenkiKikanYY)
+                    fromZenki_YY = NullReplace.NStr(CFBR.FromZenkiKikanYY)
                 End If
             End If
             If CFBR.FromZenkiKikanMM < 10 Then
-                frmZKNM = " " & NullReplace.NStr(CFBR.FromZenkiKikanMM)
+                fromZenki_MM = " " & NullReplace.NStr(CFBR.FromZenkiKikanMM)
             Else
-                frmZKNM = NullReplace.NStr(CFBR.FromZenkiKikanMM)
+                fromZenki_MM = NullReplace.NStr(CFBR.FromZenkiKikanMM)
             End If
             If CFBR.FromZenkiKikanDD < 10 Then
-                frmZKNY = " " & NullReplace.NStr(CFBR.FromZenkiKikanDD)
+                fromZenki_DD = " " & NullReplace.NStr(CFBR.FromZenkiKikanDD)
             Else
-                frmZKNY = NullReplace.NStr(CFBR.FromZenkiKikanDD)
+                fromZenki_DD = NullReplace.NStr(CFBR.FromZenkiKikanDD)
             End If
 
             If CFBR.ToZenkiKikanYY = 1 Then
-                toZKND = GanNen
+                toZenki_YY = GanNen
             Else
                 If CFBR.ToZenkiKikanYY < 10 Then
-                    toZKND = " " & NullReplace.NStr(CFBR.ToZenkiKikanYY)
+                    toZenki_YY = " " & NullReplace.NStr(CFBR.ToZenkiKikanYY)
                 Else
-                    toZKND = NullReplace.NStr(CFBR.ToZenkiKikanYY)
+                    toZenki_YY = NullReplace.NStr(CFBR.ToZenkiKikanYY)
                 End If
             End If
             If CFBR.ToZenkiKikanMM < 10 Then
-                toZKNM = " " & NullReplace.NStr(CFBR.ToZenkiKikanMM)
+                toZenki_MM = " " & NullReplace.NStr(CFBR.ToZenkiKikanMM)
             Else
-                toZKNM = NullReplace.NStr(CFBR.ToZenkiKikanMM)
+                toZenki_MM = NullReplace.NStr(CFBR.ToZenkiKikanMM)
             End If
             If CFBR.ToZenkiKikanDD < 10 Then
-                toZKNY = " " & NullReplace.NStr(CFBR.ToZenkiKikanDD)
+                toZenki_DD = " " & NullReplace.NStr(CFBR.ToZenkiKikanDD)
             Else
-                toZKNY = NullReplace.NStr(CFBR.ToZenkiKikanDD)
+                toZenki_DD = NullReplace.NStr(CFBR.ToZenkiKikanDD)
             End If
 
 
@@ -766,21 +766,21 @@ Public Class ZaiCfBunsekiHyoXlsOutputEdit
             Zenkidate.Append(Ji)
             Zenkidate.Append(" ")
             Zenkidate.Append(fromZenki_GGG)
-            Zenkidate.Append(frmZKND)
+            Zenkidate.Append(fromZenki_YY)
             Zenkidate.Append(Nen)
-            Zenkidate.Append(frmZKNM)
+            Zenkidate.Append(fromZenki_MM)
             Zenkidate.Append(Tuki)
-            Zenkidate.Append(frmZKNY)
+            Zenkidate.Append(fromZenki_DD)
             Zenkidate.Append(Hi)
             Zenkidate.Append(vbLf)
             Zenkidate.Append(Itaru)
             Zenkidate.Append(" ")
             Zenkidate.Append(toZenki_GGG)
-            Zenkidate.Append(toZKND)
+            Zenkidate.Append(toZenki_YY)
             Zenkidate.Append(Nen)
-            Zenkidate.Append(toZKNM)
+            Zenkidate.Append(toZenki_MM)
             Zenkidate.Append(Tuki)
-            Zenkidate.Append(toZKNY)
+            Zenkidate.Append(toZenki_DD)
             Zenkidate.Append(Hi)
             xlscre.Cell("D33").Value = Zenkidate.ToString
 
