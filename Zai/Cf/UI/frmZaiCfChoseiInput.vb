@@ -450,11 +450,11 @@ Public Class frmZaiCfChoseiInput
             ' Focus is moved away from the grid and back so any open cell edit is committed
             ' before the save.
             If Me.ActiveControl Is shtChoseiKamokuList Then
-                Dim strtemp As System.Windows.Forms.Control = Nothing
-                strtemp = Me.ActiveControl()
+                Dim activeCtrl As System.Windows.Forms.Control = Nothing
+                activeCtrl = Me.ActiveControl()
                 Me.ActiveControl = uclBaseFunction
                 SetKingaku()
-                Me.ActiveControl = strtemp
+                Me.ActiveControl = activeCtrl
             End If
             ' Saved first so the printed report reads the current amounts.
             SetChoseiKamokuUpdate()
