@@ -493,11 +493,11 @@ Partial Public Class frmZaiCfKamokuInput
                     Dim choseiCode As String = Me.shtKamokuList(column, row).Text
                     ' The name is looked up by both input kind and detail code, with quotes
                     ' doubled. If nothing matches, the name cell keeps its previous text.
-                    Dim orders As String = String.Format("ChoseiInputKbn='{0}' AND ChoseiKamokuCode='{1}'", _
+                    Dim condition As String = String.Format("ChoseiInputKbn='{0}' AND ChoseiKamokuCode='{1}'", _
                                                          If(choseiKbn, String.Empty).Replace("'", "''"), _
                                                          If(choseiCode, String.Empty).Replace("'", "''"))
                     Dim rows() As ZaiCFChoseiKamokuData.M_ZaiCFChoseiKamokuRow
-                    rows = CType(Me.guiChoseiKamokuGuide.GuideData.M_ZaiCFChoseiKamoku.Select(orders), ZaiCFChoseiKamokuData.M_ZaiCFChoseiKamokuRow())
+                    rows = CType(Me.guiChoseiKamokuGuide.GuideData.M_ZaiCFChoseiKamoku.Select(condition), ZaiCFChoseiKamokuData.M_ZaiCFChoseiKamokuRow())
                     If rows.Length > 0 Then
                         Me.shtKamokuList(column + 1, row).Text = rows(0).ChoseiKamokuName
                     End If
