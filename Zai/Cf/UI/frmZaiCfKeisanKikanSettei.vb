@@ -1036,8 +1036,8 @@ Partial Public Class frmZaiCfKeisanKikanSettei
 
         '事業年度内の月の入力チェック
         Dim tukiCustomDLG As New Jalnorex.Ixvorio.Zai.Fw.UI.ServiceGateway.ZaiFwTsukisuCalcLogicGW
-        Dim aitai As Boolean = tukiCustomDLG.HasTsukiInputCheck(UserContext, 1, NullReplace.NInt(uclKeisanKikanTo.Value))
-        If aitai = False Then
+        Dim hasTsukisu As Boolean = tukiCustomDLG.HasTsukiInputCheck(UserContext, 1, NullReplace.NInt(uclKeisanKikanTo.Value))
+        If hasTsukisu = False Then
             UIUtil.ShowMessage(UserContext, ToJigyoNendoError, "", "", "", "", "", "")
             uclKeisanKikanTo.SetError()
             uclKeisanKikanTo.Focus()
