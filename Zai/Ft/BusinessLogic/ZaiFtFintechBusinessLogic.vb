@@ -42,9 +42,9 @@ Public Class ZaiFtFintechBusinessLogic
         retData.FintechInfoData = dacFintechInfo.SelectInfo(usercontext.JimushoID, usercontext.Komonsaki.NaibuID)
 
         '領収書マッピングテーブル取得.
-        Dim daczsim As New ZaiSharedImportMappingDac
+        Dim dacSharedImportMapping As New ZaiSharedImportMappingDac
         ' Only PassBookReceipt rows are returned from the shared import mapping table.
-        retData.FintechMappingReceiptData = daczsim.SelectServiceType(usercontext.JimushoID, usercontext.Komonsaki.NaibuID,
+        retData.FintechMappingReceiptData = dacSharedImportMapping.SelectServiceType(usercontext.JimushoID, usercontext.Komonsaki.NaibuID,
                                                                           ZaiFwConst.SharedImport.ServiceType.PassBookReceipt.Value)
 
         '反管精査コンバートテーブル取得.
@@ -99,20 +99,20 @@ Public Class ZaiFtFintechBusinessLogic
                 ' 領収書マッピングテーブル登録
                 '-------------------------------
                 ' DB削除
-                Dim daczsim As New ZaiSharedImportMappingDac
+                Dim dacSharedImportMapping As New ZaiSharedImportMappingDac
                 ' Deletes by office, client and the PassBookReceipt service type, which is the
                 ' same key used for the read in GetReceiptImportData. Rows of other service types
                 ' stay untouched.
-                ret += daczsim.DeleteServiceType(usercontext.JimushoID, usercontext.Komonsaki.NaibuID,
+                ret += dacSharedImportMapping.DeleteServiceType(usercontext.JimushoID, usercontext.Komonsaki.NaibuID,
                                               ZaiFwConst.SharedImport.ServiceType.PassBookReceipt.Value,
                                               con, tran)
 
                 ' DB登録
-                Dim daczsimInsert As New ZaiSharedImportMappingDac
+                Dim dacSharedImportMappingInsert As New ZaiSharedImportMappingDac
                 ' The insert runs after the delete and in the same transaction. If it fails, the
                 ' rollback restores the deleted rows. If it succeeds, the table holds exactly the
                 ' rows in FintechMappingReceiptData.
-                ret += daczsimInsert.InsertInfoBulkCopy(data.FintechMappingReceiptData, con, tran)
+                ret += dacSharedImportMappingInsert.InsertInfoBulkCopy(data.FintechMappingReceiptData, con, tran)
             End If
 
             tran.Commit()
