@@ -894,36 +894,36 @@ Public Class frmZaiFtBankDataImport
             'ヒットしたマッピング情報
             Dim kagetsuMappingData As ZaiFintechMappingBankData.M_ZaiFintechMappingBankRow = Nothing
             '利用場所の指定があるマッピングを連番順に検索
-            For Each mction In From x In mappingList
+            For Each mappingRow In From x In mappingList
                                  Where Not x.PlaceName.Trim = "" Order By x.Renban
                 Dim isHit As Boolean = False
-                If mction.IsGenreIDNull OrElse mction.GenreID = genreWork Then
+                If mappingRow.IsGenreIDNull OrElse mappingRow.GenreID = genreWork Then
                     ' 1 = contains, 2 = starts with, 3 = ends with, 4 = exact match, all
                     ' case-sensitive ordinal. Any other PlaceConditions value never matches.
                     ' Example: PlaceName "ABC Mart Shibuya" matches a mapping with "Mart" under 1
                     ' but not under 2.
-                    Select Case mction.PlaceConditions
+                    Select Case mappingRow.PlaceConditions
                         Case "1"
-                            isHit = data.PlaceName.Contains(mction.PlaceName)
+                            isHit = data.PlaceName.Contains(mappingRow.PlaceName)
                         Case "2"
-                            isHit = data.PlaceName.StartsWith(mction.PlaceName, StringComparison.Ordinal)
+                            isHit = data.PlaceName.StartsWith(mappingRow.PlaceName, StringComparison.Ordinal)
                         Case "3"
-                            isHit = data.PlaceName.EndsWith(mction.PlaceName, StringComparison.Ordinal)
+                            isHit = data.PlaceName.EndsWith(mappingRow.PlaceName, StringComparison.Ordinal)
                         Case "4"
-                            isHit = data.PlaceName = mction.PlaceName
+                            isHit = data.PlaceName = mappingRow.PlaceName
                     End Select
                 End If
                 If isHit Then
-                    kagetsuMappingData = mction
+                    kagetsuMappingData = mappingRow
                     Exit For
                 End If
             Next
             'ヒットしなかったら利用場所の指定がないマッピングを適用する
             If kagetsuMappingData Is Nothing Then
-                For Each mction In From x In mappingList
+                For Each mappingRow In From x In mappingList
                                      Where x.PlaceName.Trim = "" Order By x.Renban
-                    If mction.IsGenreIDNull OrElse mction.GenreID = genreWork Then
-                        kagetsuMappingData = mction
+                    If mappingRow.IsGenreIDNull OrElse mappingRow.GenreID = genreWork Then
+                        kagetsuMappingData = mappingRow
                         Exit For
                     End If
                 Next
