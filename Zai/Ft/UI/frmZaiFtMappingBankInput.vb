@@ -1630,17 +1630,17 @@ Public Class frmZaiFtMappingBankInput
 
             ' 選択されカテゴリID
             Dim ctid As String = NStr(CType(Me.cboCategory.SelectedItem, GrapeCity.Win.Input.ComboItem).Value)
-            Dim Gikang As EnumerableRowCollection(Of ZaiFintechMappingBankData.M_ZaiFintechMappingBankRow)
-            Gikang = From o As ZaiFintechMappingBankData.M_ZaiFintechMappingBankRow _
+            Dim mappingBankRows As EnumerableRowCollection(Of ZaiFintechMappingBankData.M_ZaiFintechMappingBankRow)
+            mappingBankRows = From o As ZaiFintechMappingBankData.M_ZaiFintechMappingBankRow _
                         In Me.mappingBankData.M_ZaiFintechMappingBank _
                         Where o.CategoryID = ctid Order By o.Renban
 
             ' A category with no saved mappings still shows one empty row to type into.
-            If Gikang.Count = 0 Then
+            If mappingBankRows.Count = 0 Then
                 Me.AddEmptyMRow()
             Else
 
-                Me.dgdKamokuMapping.MaxMRows = Gikang.Count
+                Me.dgdKamokuMapping.MaxMRows = mappingBankRows.Count
 
                 Me.dgdKamokuMapping.Controller.InitSheet()
 
@@ -1648,9 +1648,9 @@ Public Class frmZaiFtMappingBankInput
                 Dim placePosition As CellPosition = Me.GetIndex(CellName.PlaceConditions)
                 Dim tekiyoPosition As CellPosition = Me.GetIndex(CellName.TekiyoConditions)
 
-                For cnt As Integer = 0 To Gikang.Count - 1
+                For cnt As Integer = 0 To mappingBankRows.Count - 1
 
-                    Dim rowData As ZaiFintechMappingBankData.M_ZaiFintechMappingBankRow = Gikang(cnt)
+                    Dim rowData As ZaiFintechMappingBankData.M_ZaiFintechMappingBankRow = mappingBankRows(cnt)
                     '-------------------------------------------------
                     ' ジャンル
                     UIUtil.SetSheetValue(Me.dgdKamokuMapping, cnt, gPosition.Column, gPosition.Row, rowData.NGenreID)
