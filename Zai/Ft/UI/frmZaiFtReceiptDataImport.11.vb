@@ -457,22 +457,22 @@ PASSBOOK_END:
 
 
 
-        Dim yokinYusenKimen As String = String.Empty
+        Dim yokinKariKashiKbn As String = String.Empty
 
         ' Deposit side: "1" is debit, "0" is credit, and empty means unknown. It is written only
         ' for passbook and book lines.
         If Not isKariInput.HasValue Then
-            yokinYusenKimen = String.Empty
+            yokinKariKashiKbn = String.Empty
         ElseIf isKariInput Then
-            yokinYusenKimen = "1"
+            yokinKariKashiKbn = "1"
         Else
-            yokinYusenKimen = "0"
+            yokinKariKashiKbn = "0"
         End If
 
         '預金科目の貸借区分（借方(1)/貸方(0)）
         If (row.DataClass = ZaiFwConst.SharedImport.DataClass.Passbook.Value) _
                 OrElse (row.DataClass = ZaiFwConst.SharedImport.DataClass.AccountingBook.Value) Then
-            row.YokinKariKashiKbn = yokinYusenKimen
+            row.YokinKariKashiKbn = yokinKariKashiKbn
         End If
 
 
