@@ -89,7 +89,7 @@ Partial Public Class frmZaiFtReceiptDataImport
         ' already deleted.
         For iLoop = 0 To imageFiles.Count - 1
             Try
-                Dim espimageFile As String = imageFiles(iLoop)
+                Dim pageImageFile As String = imageFiles(iLoop)
                 Dim angleDegrees As Double = 0
                 ' Angles is keyed by the 1-based page number. The adjust results below are indexed
                 ' from 0.
@@ -105,12 +105,12 @@ Partial Public Class frmZaiFtReceiptDataImport
                 ' Pages with no angle and no crop box are passed through unchanged at the original
                 ' path.
                 If angleDegrees <> 0 OrElse (resultData IsNot Nothing AndAlso resultData.bbox IsNot Nothing) Then
-                    Using originalImage As Image = ZaiFwUIUtil.GetExifInfoReflectionImage(espimageFile)
+                    Using originalImage As Image = ZaiFwUIUtil.GetExifInfoReflectionImage(pageImageFile)
                         Dim cuttingLocation As List(Of Integer) = Nothing
                         ' The page is turned back by the detected angle. CInt rounds the angle to
                         ' whole degrees for the image.
                         Using newImage As Image = ZaiFwUIUtil.ImageRotate(originalImage, CInt(angleDegrees) * -1, cuttingLocation)
-                            Dim cutImageFilePath As String = Path.Combine(workPath, $"{Path.GetFileNameWithoutExtension(espimageFile)}_Cut.jpg")
+                            Dim cutImageFilePath As String = Path.Combine(workPath, $"{Path.GetFileNameWithoutExtension(pageImageFile)}_Cut.jpg")
                             ' When a crop box exists, the page is cropped and field positions are
                             ' not moved. Positions are moved only for rotation without a crop box.
                             If resultData Is Nothing OrElse resultData.bbox Is Nothing Then
@@ -167,8 +167,8 @@ Partial Public Class frmZaiFtReceiptDataImport
                                 End If
                             Else
                                 '切り抜き
-                                Using accomplishment As New Bitmap(resultData.bbox(2) - resultData.bbox(0), resultData.bbox(3) - resultData.bbox(1))
-                                    Using graphic As Graphics = Graphics.FromImage(accomplishment)
+                                Using cutImage As New Bitmap(resultData.bbox(2) - resultData.bbox(0), resultData.bbox(3) - resultData.bbox(1))
+                                    Using graphic As Graphics = Graphics.FromImage(cutImage)
                                         graphic.DrawImage(newImage, New Rectangle(0, 0,
                                                                                   resultData.bbox(2) - resultData.bbox(0),
                                                                                   resultData.bbox(3) - resultData.bbox(1)),
@@ -177,7 +177,7 @@ Partial Public Class frmZaiFtReceiptDataImport
                                                                         resultData.bbox(3) - resultData.bbox(1)),
                                                           GraphicsUnit.Pixel)
                                     End Using
-                                    accomplishment.Save(cutImageFilePath)
+                                    cutImage.Save(cutImageFilePath)
                                 End Using
                                 imageError = 0
                             End If
@@ -187,7 +187,7 @@ Partial Public Class frmZaiFtReceiptDataImport
                         End Using
                     End Using
                 Else
-                    analysisInstructData.CutImagePath.Add(espimageFile)
+                    analysisInstructData.CutImagePath.Add(pageImageFile)
                 End If
             Catch ex As Exception
                 Logger.Instance.WriteLine(LogLevel.ERROR, "画像イメージ調整エラー：{0}", ExceptionMessage(ex, String.Empty))
