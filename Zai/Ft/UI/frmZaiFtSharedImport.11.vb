@@ -186,8 +186,8 @@ Partial Public Class frmZaiFtSharedImport
     ''' 取込データ指定
     ''' </summary>
     Private Function GetImportFilePath() As String
-        Dim imc As New Framework.UI.ServiceGateway.FwkFolderSettingLogicGW
-        Dim defaultPath As String = imc.GetFolderPath(UserContext, "ExportFolderPath")
+        Dim folderGW As New Framework.UI.ServiceGateway.FwkFolderSettingLogicGW
+        Dim defaultPath As String = folderGW.GetFolderPath(UserContext, "ExportFolderPath")
         ' A per-client subfolder is preferred when it exists; otherwise the dialog opens at
         ' the configured export folder.
         Dim keKomonsakiPath As String = System.IO.Path.Combine(defaultPath, Me.UserContext.Komonsaki.KomonsakiID)
