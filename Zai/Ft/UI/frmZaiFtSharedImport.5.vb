@@ -198,7 +198,7 @@ Partial Public Class frmZaiFtSharedImport
                 Return
             End If
 
-            Dim hasSuzumeKanjo As Boolean = False
+            Dim hasDiffKanjo As Boolean = False
             Dim hasShokuchiKanjo As Boolean = False
             Dim massage As String
 
@@ -210,11 +210,11 @@ Partial Public Class frmZaiFtSharedImport
                 targetDr.KashiKamokuNaibuID = shokuchiKanjoRow.KamokuNaibuID OrElse
                 targetDr.KashiKamokuNaibuID = fukugoKanjoRow.KamokuNaibuID) Then
 
-                hasSuzumeKanjo = True
+                hasDiffKanjo = True
 
             End If
 
-            If hasSuzumeKanjo Then
+            If hasDiffKanjo Then
                 ''コピーしてよろしいですか？「諸口科目と複合科目は伝票を
                 ''構成する各行の科目を自由に指定してください。」
                 If UIUtil.ShowMessage(Me.UserContext, "Zai_Con_ShiwakeCopy") <> Windows.Forms.DialogResult.Yes Then
