@@ -864,8 +864,8 @@ Public Class frmZaiFtSharedMappingAiteKamoku
             '請求区分により変動する項目の可否及びリドロー
             If seikyukbn.ControlKbn = "1" Then
                 dgdMapping(mRowIndex, "AiteTokureiName").Enabled = True
-                Dim unkoTokureiNameEditor As SuperiorComboEditor = CType(dgdMapping(mRowIndex, "AiteTokureiName").Editor, SuperiorComboEditor)
-                dgdMapping(mRowIndex, "AiteTokureiName").Value = unkoTokureiNameEditor.FindString(mapping.TokureiName, GrapeCity.Win.ElTabelle.Editors.TargetMember.Value)
+                Dim aiteTokureiNameEditor As SuperiorComboEditor = CType(dgdMapping(mRowIndex, "AiteTokureiName").Editor, SuperiorComboEditor)
+                dgdMapping(mRowIndex, "AiteTokureiName").Value = aiteTokureiNameEditor.FindString(mapping.TokureiName, GrapeCity.Win.ElTabelle.Editors.TargetMember.Value)
             Else
                 dgdMapping(mRowIndex, "AiteTokureiName").Enabled = False
                 dgdMapping(mRowIndex, "AiteTokureiName").Value = String.Empty
