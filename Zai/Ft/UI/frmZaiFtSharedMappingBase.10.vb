@@ -314,18 +314,18 @@ Partial Public Class frmZaiFtSharedMappingBase : Inherits frmZaiFwFormBase
         Next
         ' At least one cell bound to TokureiName must exist, or indexing editList(0) throws.
         ' One editor instance is then shared by all such cells.
-        Dim cbEso As SuperiorComboEditor = DirectCast(editList(0).Editor, SuperiorComboEditor)
+        Dim cbTokureiName As SuperiorComboEditor = DirectCast(editList(0).Editor, SuperiorComboEditor)
         ' The first blank item has a DBNull value, so no exemption can be chosen.
-        cbEso.Items.Add(New GrapeCity.Win.ElTabelle.Editors.ComboItem(0, Nothing, "", "", DBNull.Value))
+        cbTokureiName.Items.Add(New GrapeCity.Win.ElTabelle.Editors.ComboItem(0, Nothing, "", "", DBNull.Value))
 
         For Each row As ZaiInvoiceTokureiInfoData.M_ZaiInvoiceTokureiInfoRow In Me.InvoiceTokureiData.M_ZaiInvoiceTokureiInfo
             ' Shown as "Renban:TokureiName" (for example Renban 3 gives "3:" plus the name).
             ' The stored value is TokureiName alone.
-            cbEso.Items.Add(New GrapeCity.Win.ElTabelle.Editors.ComboItem(0, Nothing, row.Renban.ToString & ":" & row.TokureiName, "", row.TokureiName))
+            cbTokureiName.Items.Add(New GrapeCity.Win.ElTabelle.Editors.ComboItem(0, Nothing, row.Renban.ToString & ":" & row.TokureiName, "", row.TokureiName))
         Next
 
         For Each exEditor As TCell In editList
-            exEditor.Editor = cbEso
+            exEditor.Editor = cbTokureiName
         Next
 
 
@@ -340,16 +340,16 @@ Partial Public Class frmZaiFtSharedMappingBase : Inherits frmZaiFwFormBase
                     End If
                 Next
             Next
-            Dim cbReceiptEso As SuperiorComboEditor = DirectCast(editRcList(0).Editor, SuperiorComboEditor)
+            Dim cbReceiptYoso As SuperiorComboEditor = DirectCast(editRcList(0).Editor, SuperiorComboEditor)
             ' This item stores String.Empty as its value.
-            cbReceiptEso.Items.Add(New GrapeCity.Win.ElTabelle.Editors.ComboItem(0, Nothing, "[指定しない]", "", String.Empty))
+            cbReceiptYoso.Items.Add(New GrapeCity.Win.ElTabelle.Editors.ComboItem(0, Nothing, "[指定しない]", "", String.Empty))
 
             For Each item As ZaiFintechYosoConvertReceiptData.M_ZaiFintechYosoConvertReceiptRow In Me.FintechYosoConvertReceiptData.M_ZaiFintechYosoConvertReceipt.OrderBy(Function(x) x.ReceiptYoso)
-                cbReceiptEso.Items.Add(New GrapeCity.Win.ElTabelle.Editors.ComboItem(0, Nothing, item.ReceiptYosoName, "", item.ReceiptYoso))
+                cbReceiptYoso.Items.Add(New GrapeCity.Win.ElTabelle.Editors.ComboItem(0, Nothing, item.ReceiptYosoName, "", item.ReceiptYoso))
             Next
 
             For Each exEditor As TCell In editRcList
-                exEditor.Editor = cbReceiptEso
+                exEditor.Editor = cbReceiptYoso
             Next
         End If
 
