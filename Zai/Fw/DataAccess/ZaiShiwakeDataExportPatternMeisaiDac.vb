@@ -91,11 +91,11 @@ Public Class ZaiShiwakeDataExportPatternMeisaiDac
     End Function
 
     Private Function GetZaiShiwakeDataExportPatternMeisaiSet() As System.Data.DataSet
-        Dim StmnErrList As New ZaiShiwakeDataExportPatternMeisaiData
+        Dim ds As New ZaiShiwakeDataExportPatternMeisaiData
         ' Makes string comparison in the returned set's filters, sorts and unique constraints
         ' case-sensitive, so IDs that differ only in letter case stay distinct.
-        StmnErrList.CaseSensitive = True
-        Return StmnErrList
+        ds.CaseSensitive = True
+        Return ds
 
     End Function
 

@@ -55,11 +55,11 @@ Public Class ZaiShiwakeDataExportPatternUserDac
 	End Function
 
        Private Function GetZaiShiwakeDataExportPatternSet() As System.Data.DataSet
-           Dim StmnErrList As New ZaiShiwakeDataExportPatternData
+           Dim ds As New ZaiShiwakeDataExportPatternData
            ' Case-sensitive comparison keeps pattern values that differ only in letter case
            ' distinct in the set's filters, sorts and unique constraints.
-           StmnErrList.CaseSensitive = True
-           Return StmnErrList
+           ds.CaseSensitive = True
+           Return ds
 
        End Function
 
