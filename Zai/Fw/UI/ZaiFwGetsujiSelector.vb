@@ -3319,23 +3319,23 @@ Public Class ZaiFwGetsujiSelector
 
         '仕訳確定月より下の月の選択を確定から入力に切り替える
         Dim tsukisuCopy As String = If(UserContext.User.IsKomonsakiUser, "Komonsaki", "")
-        Dim craseTsuki As Integer 'tsukiを決算月をまたがない形にしたもの
+        Dim targetTsukisu As Integer 'tsukiを決算月をまたがない形にしたもの
 
         ' Slots are matched to rows by Tsukisu and KiKbn. Tsuki 14–16 look up Tsukisu 1–3 with
         ' KiKbn '0', and tsuki 1–13 keep their number with KiKbn '1'. Example: tsuki 15 looks up
         ' Tsukisu 2 with KiKbn '0'.
         For tsuki As Integer = 16 To 1 Step -1
             If tsuki > 13 Then
-                craseTsuki = tsuki - 13
+                targetTsukisu = tsuki - 13
                 kiKbn = 0
             Else
-                craseTsuki = tsuki
+                targetTsukisu = tsuki
                 kiKbn = 1
             End If
 
             Dim dataRow() As CZaiTsukisuExpansionData.C_ZaiTsukisuExpansionRow =
                 DirectCast(m_TsukisuExpansionData.TsukisuExpansionDs.C_ZaiTsukisuExpansion.Select(
-                    String.Format("Tsukisu={0} AND KiKbn='{1}'", craseTsuki, kiKbn)), CZaiTsukisuExpansionData.C_ZaiTsukisuExpansionRow())
+                    String.Format("Tsukisu={0} AND KiKbn='{1}'", targetTsukisu, kiKbn)), CZaiTsukisuExpansionData.C_ZaiTsukisuExpansionRow())
             ' A button whose filter matches no row, or several rows, is left unchanged.
             If dataRow.Length = 1 Then
                 ' ConvertTsukiState also rewrites m_TsukiState and may set InputStartTsukisu.
