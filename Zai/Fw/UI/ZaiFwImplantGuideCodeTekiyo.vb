@@ -538,7 +538,7 @@ Public Class ZaiFwImplantGuideCodeTekiyo
     ''' <remarks></remarks>
     Private Function SelectFurigana(ByVal FuriganaString As String) As Boolean
         Dim result As Boolean = False
-        Dim izon As String
+        Dim codeTekiyoId As String
 
         'ふりがなで検索する
         Me.GuideSetting(" Furigana Like'" & Strings.EscapeQ(FuriganaString, True) & "*'")
@@ -551,18 +551,18 @@ Public Class ZaiFwImplantGuideCodeTekiyo
                 'データが存在しない場合
                 Me.GuideSetting(Me.oldAdditionalFilter)
             Case 1
-                izon = Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(m_GuideView(0).Item("CodeTekiyoID"))
+                codeTekiyoId = Jalnorex.Ixvorio.Framework.Library.NullReplace.NStr(m_GuideView(0).Item("CodeTekiyoID"))
                 If shtKoteiTekiyo.MaxMRows > 0 Then
                     For i As Integer = 0 To 2 Step 1
                         Dim columnIndex As Integer = i * 2
                         Dim position As New MPosition(0, columnIndex, 0)
-                        If Object.Equals(shtKoteiTekiyo(position).Value, izon) Then
+                        If Object.Equals(shtKoteiTekiyo(position).Value, codeTekiyoId) Then
                             shtKoteiTekiyo.ActivePosition = position
                             shtKoteiTekiyo.TopLeft = New MPosition(0, 0, 0)
                         End If
                     Next
                 End If
-                SelectGuide(izon)
+                SelectGuide(codeTekiyoId)
 
                 result = True
         End Select
