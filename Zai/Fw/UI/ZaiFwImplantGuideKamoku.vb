@@ -270,9 +270,9 @@ Public Class ZaiFwImplantGuideKamoku
         '勘定科目大区分毎のループ   
         Dim RangeNames() As String = {"RangeShisan", "RangeFusaiJunshisan",
                                           "RangeHiyo2", "RangeShueki", "RangeSeizogenka"}
-        For shisakuCol As Integer = 0 To RangeNames.Length - 1
+        For rangeIndex As Integer = 0 To RangeNames.Length - 1
             '資産・負債・費用・収益・製造に指定された区分の取得
-            rowKamoku = ZaiFwUIUtil.GetYosoShikibestuRow(ZaiFwUIUtil.KamokuKbn.KanjoKamoku, String.Format("'{0}'", RangeNames(shisakuCol)), Me.myParent.YosoShikibetsuData)
+            rowKamoku = ZaiFwUIUtil.GetYosoShikibestuRow(ZaiFwUIUtil.KamokuKbn.KanjoKamoku, String.Format("'{0}'", RangeNames(rangeIndex)), Me.myParent.YosoShikibetsuData)
             ' This is an upper bound, not a count. Three rows give 2, and ReDim makes three slots;
             ' no rows give -1 and an empty array.
             YosoKbnCnt = rowKamoku.Length - 1
@@ -282,7 +282,7 @@ Public Class ZaiFwImplantGuideKamoku
                 Limits(i) = rowKamoku(i).YosoKbn
             Next
             '取得した区分を区分毎の保管配列に格納
-            KamokuLimits(shisakuCol) = CType(Limits.Clone, String())
+            KamokuLimits(rangeIndex) = CType(Limits.Clone, String())
         Next
 
         'データセットの変更を反映
