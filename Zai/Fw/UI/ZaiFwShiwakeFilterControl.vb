@@ -469,24 +469,24 @@ Partial Public Class ZaiFwShiwakeFilterControl
           listData.AcceptChanges()
         End If
 
-        Dim acolumn As New DataColumn("ValueColumn", GetType(String))
-        acolumn.Expression = ValueColumnName
-        listData.Columns.Add(acolumn)
+        Dim valueColumn As New DataColumn("ValueColumn", GetType(String))
+        valueColumn.Expression = ValueColumnName
+        listData.Columns.Add(valueColumn)
 
-        Dim ccolumn As New DataColumn("DisPlayColumn", GetType(String))
+        Dim displayColumn As New DataColumn("DisPlayColumn", GetType(String))
 
         If IsDateOfShiwake AndAlso KessanKbnColumnName <> String.Empty Then
-          listData.Columns.Add(ccolumn)
-          ccolumn.Expression = nameOfFilterDateColumn
+          listData.Columns.Add(displayColumn)
+          displayColumn.Expression = nameOfFilterDateColumn
         ElseIf DisplayValueFormat IsNot Nothing AndAlso Not DisplayValueFormat.Trim() = String.Empty Then
-          listData.Columns.Add(ccolumn)
+          listData.Columns.Add(displayColumn)
           For Each row As DataRow In listData.Rows
             ' DisplayValueFormat is appended after "{0", so it must start with ":" or ",". For
             ' example ":#,0" makes "{0:#,0}", and 1234 shows as "1,234".
             row("DisPlayColumn") = If(row(DisplayColumnName) Is Nothing, "", String.Format("{0" & DisplayValueFormat & "}", row(DisplayColumnName)))
           Next
         ElseIf listData.Columns(Me.ValueColumnName).DataType Is GetType(Boolean) Then
-          listData.Columns.Add(ccolumn)
+          listData.Columns.Add(displayColumn)
           For Each row As DataRow In listData.Rows
             row("DisPlayColumn") = If(CType(row(Me.ValueColumnName), Boolean), "チェックあり", "チェックなし")
           Next
@@ -495,8 +495,8 @@ Partial Public Class ZaiFwShiwakeFilterControl
           listData.Columns.Add(New DataColumn("DisPlayColumnDmy", GetType(String)))
           ' The expression shows the marker when one is set, otherwise the name. Null or "" gives
           ' "(未入力)", and "  " gives "(空白)".
-          ccolumn.Expression = "IIF(LEN([DisPlayColumnDmy]) > 0, [DisPlayColumnDmy], [" & DisplayColumnName & "])"
-          listData.Columns.Add(ccolumn)
+          displayColumn.Expression = "IIF(LEN([DisPlayColumnDmy]) > 0, [DisPlayColumnDmy], [" & DisplayColumnName & "])"
+          listData.Columns.Add(displayColumn)
           For Each row As DataRow In (From x In listData Where x(Me.DisplayColumnName) Is DBNull.Value OrElse x(Me.DisplayColumnName).ToString.Trim.Replace("　", "") = String.Empty)
             Dim codeWork As String = row(Me.DisplayColumnName).ToString
             If codeWork = String.Empty Then
@@ -508,19 +508,19 @@ Partial Public Class ZaiFwShiwakeFilterControl
         Else
           If IsKamoku OrElse IsNameJoin Then
             ' This gives code, separator and name, for example "101" + "：" + "現金" = "101：現金".
-            ccolumn.Expression = String.Format("{0} + '{1}' + {2}", DisplayCodeColumnName, Separator, DisplayColumnName)
+            displayColumn.Expression = String.Format("{0} + '{1}' + {2}", DisplayCodeColumnName, Separator, DisplayColumnName)
           Else
-            ccolumn.Expression = DisplayColumnName
+            displayColumn.Expression = DisplayColumnName
           End If
-          listData.Columns.Add(ccolumn)
+          listData.Columns.Add(displayColumn)
         End If
 
         If IsKamoku Then
-          Dim Dcolumn As New DataColumn("DescriptionColumn", GetType(String))
+          Dim descriptionColumn As New DataColumn("DescriptionColumn", GetType(String))
           ' Placeholder {1} is the usage column, {2} the code, {3} the name and {0} the separator.
           ' The description is filled only where the usage value is 1, otherwise it is ''.
-          Dcolumn.Expression = String.Format("IIF({1}=1,{2} + '{0}' + {3},'')", Separator, HojoShiyoKbnColumnName, HojoCodeColumnName, HojoNameColumnName)
-          listData.Columns.Add(Dcolumn)
+          descriptionColumn.Expression = String.Format("IIF({1}=1,{2} + '{0}' + {3},'')", Separator, HojoShiyoKbnColumnName, HojoCodeColumnName, HojoNameColumnName)
+          listData.Columns.Add(descriptionColumn)
         End If
       End If
     Finally
