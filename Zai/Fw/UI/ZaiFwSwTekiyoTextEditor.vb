@@ -260,7 +260,7 @@ Public Class ZaiFwSwTekiyoTextEditor
                     End If
                 End If
             End If
-            Dim isOcuSuccessed As Boolean = False
+            Dim isSearchSucceeded As Boolean = False
             '取引先もしくは連想摘要が選択された場合
 
             If ReadString.Substring(0, 1) = "*" AndAlso str <> ReadString Then
@@ -271,28 +271,28 @@ Public Class ZaiFwSwTekiyoTextEditor
                 ' text was converted, and for partner-filter tokens while guide 3 is shown.
                 Select Case m_DrawGuideState
                     Case 0
-                        isOcuSuccessed = m_ParentForm.RensoTekiyoGuide.SearchGuide(ReadString)
+                        isSearchSucceeded = m_ParentForm.RensoTekiyoGuide.SearchGuide(ReadString)
                     Case 1
                         Select Case m_ParentForm.KeyTekiyoGuide.KeyTekiyoKbn
                             Case 0
                                 ' InputChar, the text after the slash, is set only when this
                                 ' commit started with a slash; otherwise it is empty here.
-                                isOcuSuccessed = m_ParentForm.KeyTekiyoGuide.SearchGuide(InputChar)
+                                isSearchSucceeded = m_ParentForm.KeyTekiyoGuide.SearchGuide(InputChar)
                             Case 1
-                                isOcuSuccessed = m_ParentForm.KeyTekiyoGuide.SearchGuide(ReadString)
+                                isSearchSucceeded = m_ParentForm.KeyTekiyoGuide.SearchGuide(ReadString)
                         End Select
                     Case 2
-                        isOcuSuccessed = m_ParentForm.CodeTekiyoGuide.SearchGuide(ReadString)
+                        isSearchSucceeded = m_ParentForm.CodeTekiyoGuide.SearchGuide(ReadString)
                     Case 3
-                        isOcuSuccessed = m_ParentForm.TorihikisakiGuide.SearchGuide(ReadString)
+                        isSearchSucceeded = m_ParentForm.TorihikisakiGuide.SearchGuide(ReadString)
                 End Select
             End If
 
-            If isOcuSuccessed = False AndAlso str <> ReadString AndAlso Not isTokurei AndAlso Not isTorihikisakiFilterOn Then
+            If isSearchSucceeded = False AndAlso str <> ReadString AndAlso Not isTokurei AndAlso Not isTorihikisakiFilterOn Then
                 iCheck = True
             End If
             '*による科目が指定された場合
-            If isOcuSuccessed = False Then
+            If isSearchSucceeded = False Then
                 ' "*" followed by up to four digits names an account code; for example, "*123"
                 ' looks up code 123. A result of -1 from GetKamokuNaibuID means not found, and the
                 ' input is dropped either way. A lone "*" fails IsNumeric on the empty rest and is
@@ -335,7 +335,7 @@ Public Class ZaiFwSwTekiyoTextEditor
 
             End If
 
-            If Not isOcuSuccessed Then
+            If Not isSearchSucceeded Then
                 '前回の摘要
                 If m_isAsteriskInput AndAlso ReadString = "*" Then
 
