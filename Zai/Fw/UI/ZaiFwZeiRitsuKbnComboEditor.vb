@@ -511,21 +511,21 @@ Public Class ZaiFwZeiRitsuKbnComboEditor
         Dim i As Integer
         ' -1 is returned when nothing is selected, when the blank entry is selected, or when no
         ' list entry has a ZeiritsuKbn equal to the selected Value.
-        Dim ResultZeirihy As Decimal = -1
+        Dim ResultZeiritsu As Decimal = -1
 
         If Me.SelectedItem IsNot Nothing Then
             ' The blank entry has empty content, so it never yields a rate.
             If Not CStr(Me.SelectedItem.Content).Equals("") Then
                 For i = 0 To m_GetZeiRitsuList.Length - 1
                     If m_GetZeiRitsuList(i).ZeiritsuKbn = NStr(Me.SelectedItem.Value) Then
-                        ResultZeirihy = m_GetZeiRitsuList(i).Zeiritsu
+                        ResultZeiritsu = m_GetZeiRitsuList(i).Zeiritsu
                         Exit For
                     End If
                 Next
             End If
         End If
 
-        Return ResultZeirihy
+        Return ResultZeiritsu
     End Function
 
     ''' <summary>選択されている税率を返します。</summary>
