@@ -230,12 +230,12 @@ Public Class frmZaiFwKazeiKbnGuide
             Me.Guideds.Tables(0).Rows.Add(newRow)
         End If
 
-        For Each Ars As ZaiFwKazeiKbnData In m_GuideData
-            If Not KazeiKbnExclusionList.Contains(Ars.KazeiKbn) Then
+        For Each kazeiKbnData As ZaiFwKazeiKbnData In m_GuideData
+            If Not KazeiKbnExclusionList.Contains(kazeiKbnData.KazeiKbn) Then
                 newRow = Me.Guideds.Tables(0).NewRow()
                 ' The integer category is stored as text, for example 12 becomes "12".
-                newRow("Code") = Ars.KazeiKbn
-                newRow("Name") = Ars.Name
+                newRow("Code") = kazeiKbnData.KazeiKbn
+                newRow("Name") = kazeiKbnData.Name
                 Me.Guideds.Tables(0).Rows.Add(newRow)
             End If
         Next
@@ -262,9 +262,9 @@ Public Class frmZaiFwKazeiKbnGuide
             Name = "主勘定に従う"
             Return Name
         End If
-        For Each Ars As ZaiFwKazeiKbnData In m_GuideData
-            If KazeiKbn = Ars.KazeiKbn Then
-                Name = Ars.Name
+        For Each kazeiKbnData As ZaiFwKazeiKbnData In m_GuideData
+            If KazeiKbn = kazeiKbnData.KazeiKbn Then
+                Name = kazeiKbnData.Name
                 Exit For
             End If
         Next
@@ -298,8 +298,8 @@ Public Class frmZaiFwKazeiKbnGuide
             Return row
         End If
         Dim p As Integer = 0
-        For Each Ars As ZaiFwKazeiKbnData In m_GuideData
-            If KazeiKbn = Ars.KazeiKbn Then
+        For Each kazeiKbnData As ZaiFwKazeiKbnData In m_GuideData
+            If KazeiKbn = kazeiKbnData.KazeiKbn Then
                 row = m_GuideData(p)
                 Exit For
             End If
