@@ -175,7 +175,7 @@ Partial Public Class frmZaiFwMenu
         '異常終了
         Dim dsAbnormalEnd As DataSet
         Dim otherUsers As List(Of String)
-        Dim bunniTsukisuAll As DataSet
+        Dim abnormalEndTsukisuAll As DataSet
 
         '月数返還対象
         Dim tsukisuData As New List(Of Integer)
@@ -205,7 +205,7 @@ Partial Public Class frmZaiFwMenu
                         '仕訳伝票入力は複数起動可能だが、他のプログラムは不可
                         If IsMainInputKbn = True OrElse IsSubInput = True Then
                             ' This is read in the loop below only under the same two conditions.
-                            bunniTsukisuAll = menuGW.GetAbnormalEndUserByTsukisu(Me.UserContext)
+                            abnormalEndTsukisuAll = menuGW.GetAbnormalEndUserByTsukisu(Me.UserContext)
                         End If
                     End If
 
@@ -228,7 +228,7 @@ Partial Public Class frmZaiFwMenu
                                 Dim copyTsukiSu = New List(Of Integer)(tsukisuData)
                                 ' Single quotes are doubled because the ID is placed inside a
                                 ' quoted DataTable.Select filter.
-                                For Each drUser As DataRow In bunniTsukisuAll.Tables(0).Select(String.Format("UserID='{0}'", targetUserID.Replace("'", "''")))
+                                For Each drUser As DataRow In abnormalEndTsukisuAll.Tables(0).Select(String.Format("UserID='{0}'", targetUserID.Replace("'", "''")))
                                     tmpTsukiSu = NullReplace.NInt(drUser.Item("Tsukisu"))
                                     If tmpTsukiSu <> 0 AndAlso copyTsukiSu.Contains(tmpTsukiSu) = False Then
                                         copyTsukiSu.Add(tmpTsukiSu)
