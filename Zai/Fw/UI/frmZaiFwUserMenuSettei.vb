@@ -1223,21 +1223,21 @@ Partial Public Class frmZaiFwUserMenuSettei
             ' Only buttons exactly two levels below the page are searched.
             For j As Integer = 0 To controlName.Controls(i).Controls.Count - 1
                 If TypeOf controlName.Controls(i).Controls(j) Is ZaiFwMenuButton Then
-                    Dim btnJuchu As ZaiFwMenuButton = DirectCast(controlName.Controls(i).Controls(j), ZaiFwMenuButton)
-                    Select Case btnJuchu.MenuID
+                    Dim btn As ZaiFwMenuButton = DirectCast(controlName.Controls(i).Controls(j), ZaiFwMenuButton)
+                    Select Case btn.MenuID
                         Case "mnuShZeigakuOutput"
                             '消費税区分により置換
-                            controlName.Controls(i).Controls(j).Text = btnJuchu.Text.Replace("%kazeiShurui%", GetDispKazeiString)
+                            controlName.Controls(i).Controls(j).Text = btn.Text.Replace("%kazeiShurui%", GetDispKazeiString)
                         Case "mnuShKikanShitei"
                             '消費税区分により置換
-                            controlName.Controls(i).Controls(j).Text = btnJuchu.Text.Replace("%kazeiShurui%", GetDispKazeiString)
+                            controlName.Controls(i).Controls(j).Text = btn.Text.Replace("%kazeiShurui%", GetDispKazeiString)
                         Case "mnuKsKojShinkokushoInput"
                             '申告書種類により置換
-                            controlName.Controls(i).Controls(j).Text = btnJuchu.Text.Replace("%ShinkokuShurui%", GetDispShinkokuString)
-                            ' btnJuchu is the same control, so this reads the text already
+                            controlName.Controls(i).Controls(j).Text = btn.Text.Replace("%ShinkokuShurui%", GetDispShinkokuString)
+                            ' btn is the same control, so this reads the text already
                             ' substituted above. It removes the empty （） pair left when the
                             ' substituted text is empty.
-                            controlName.Controls(i).Controls(j).Text = btnJuchu.Text.Replace("（）", "")
+                            controlName.Controls(i).Controls(j).Text = btn.Text.Replace("（）", "")
                     End Select
                 End If
             Next
