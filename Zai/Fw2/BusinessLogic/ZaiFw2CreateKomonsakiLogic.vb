@@ -33,7 +33,7 @@ Public Class ZaiFw2CreateKomonsakiLogic
     ''' <remarks></remarks>
     Public Function CreateKomonsaki(ByVal userContext As Jalnorex.Ixvorio.Framework.Data.UserContextData) As Boolean
 
-        Dim bizzi As New ZaiBasicInfoDac
+        Dim basicInfoDac As New ZaiBasicInfoDac
         Dim zaiBasicInfoData As ZaiBasicInfoData
         'Fw2DB取得
         Dim con As SqlClient.SqlConnection
@@ -62,7 +62,7 @@ Public Class ZaiFw2CreateKomonsakiLogic
 
         Try
             '対象管理先の登録状況を取得する
-            zaiBasicInfoData = CType(bizzi.SelectInfo(jimushoID, naibuID, Nothing, Nothing, 0), ZaiBasicInfoData)
+            zaiBasicInfoData = CType(basicInfoDac.SelectInfo(jimushoID, naibuID, Nothing, Nothing, 0), ZaiBasicInfoData)
 
             ' An already registered client returns True without writing anything, so calling this
             ' again for the same client has no effect. The Finally block still runs on this early
@@ -186,7 +186,7 @@ Public Class ZaiFw2CreateKomonsakiLogic
                 con.Dispose()
             End If
 
-            bizzi = Nothing
+            basicInfoDac = Nothing
             createKomonsakiDac = Nothing
 
             ' zaiKessanshoKabunushiGenponData is created at declaration, so this Dispose never
@@ -286,7 +286,7 @@ Public Class ZaiFw2CreateKomonsakiLogic
         Dim zaiYosoSeLiByStrings As String
 
         '月数計算ロジック作成
-        Dim ztcLogic As New ZaiFwTsukisuCalcLogic
+        Dim tsukisuCalcLogic As New ZaiFwTsukisuCalcLogic
 
         Try
 
@@ -360,7 +360,7 @@ Public Class ZaiFw2CreateKomonsakiLogic
                 '開始年月をパラメータ(開始年度)に対する頭月へ変換
                 Dim shiwakeInputKaishiTsuki As Integer
                 ' The journal input start month comes from the start of the client's fiscal year.
-                shiwakeInputKaishiTsuki = ztcLogic.ConvertNengetsuToTsuki(userContext, userContext.Komonsaki.FromJigyoNendo)
+                shiwakeInputKaishiTsuki = tsukisuCalcLogic.ConvertNengetsuToTsuki(userContext, userContext.Komonsaki.FromJigyoNendo)
                 'Fw2基本情報を更新 Ver.当適用Fw2を含め必要。Fw2適用により、科目体系評価が書き換わった物を戻すため。
                 UpdateBasicInfo(userContext, shiwakeInputKaishiTsuki, seizogenkaShiyoKbn, kamokuTaikeiNaibuID,
                                 zaiKamokuTaikeiData.M_ZaiKamokuTaikei(0).KamokuTaikeiID, zaiKamokuTaikeiData.M_ZaiKamokuTaikei(0).KamokuTaikeiSubID, zaiKamokuTaikeiData.M_ZaiKamokuTaikei(0).GyoshuKbn, zaiKamokuTaikeiData.M_ZaiKamokuTaikei(0).KamokuTaikeiName, con, trans, createKomonsakiDac)
@@ -429,23 +429,23 @@ Public Class ZaiFw2CreateKomonsakiLogic
     ''' </summary>
     Private Function GetZaimuRevision(ByVal userContext As Jalnorex.Ixvorio.Framework.Data.UserContextData) As String
         Dim dac As New FwkVersionSystemDac
-        Dim fwvd As FwkVersionSystemData
-        fwvd = dac.SelectSystemListSubNendo(userContext, "Zai", "0", 0)
+        Dim versionSystemData As FwkVersionSystemData
+        versionSystemData = dac.SelectSystemListSubNendo(userContext, "Zai", "0", 0)
 
-        If (fwvd.SystemListDs Is Nothing) OrElse
-            (fwvd.SystemListDs.Tables.Count = 0) OrElse
-            (fwvd.SystemListDs.Tables(0).Rows.Count = 0) Then
+        If (versionSystemData.SystemListDs Is Nothing) OrElse
+            (versionSystemData.SystemListDs.Tables.Count = 0) OrElse
+            (versionSystemData.SystemListDs.Tables(0).Rows.Count = 0) Then
             ' With no system row at all, the revision is "0000000000" and no exception is raised.
             Return ConvertAllZero
         End If
 
-        If IsDBNull(fwvd.SystemListDs.Tables(0).Rows(0).Item("Revision")) Then
+        If IsDBNull(versionSystemData.SystemListDs.Tables(0).Rows(0).Item("Revision")) Then
             ' A null Revision column is treated the same as a missing row.
             Return ConvertAllZero
         End If
 
         Dim parts As String()
-        parts = Split(NullReplace.NStr(fwvd.SystemListDs.Tables(0).Rows(0).Item("Revision")), ".", 3)
+        parts = Split(NullReplace.NStr(versionSystemData.SystemListDs.Tables(0).Rows(0).Item("Revision")), ".", 3)
         ' Split returns fewer than three elements for "1" or "1.2". Growing the array to three
         ' keeps parts(1) and parts(2) indexable, and the added elements are Nothing, which the
         ' padding turns into zeros.
@@ -553,19 +553,19 @@ Public Class ZaiFw2CreateKomonsakiLogic
                     ByVal kamokuNaibuID As Integer, _
                     ByVal ds As ZaiZandakaPopupData) As ZaiZandakaPopupData
 
-        Dim zzpr As ZaiZandakaPopupData.M_ZaiZandakaPopupRow
+        Dim zaiZandakaPopupRow As ZaiZandakaPopupData.M_ZaiZandakaPopupRow
         ' The row is added to the passed dataset itself, and the same instance is returned.
-        zzpr = ds.M_ZaiZandakaPopup.NewM_ZaiZandakaPopupRow
-        zzpr.JimushoID = usercontext.JimushoID
-        zzpr.NaibuID = usercontext.Komonsaki.NaibuID
-        zzpr.Renban = rowCount
-        zzpr.NZandakaKamokuNaibuID = kamokuNaibuID
+        zaiZandakaPopupRow = ds.M_ZaiZandakaPopup.NewM_ZaiZandakaPopupRow
+        zaiZandakaPopupRow.JimushoID = usercontext.JimushoID
+        zaiZandakaPopupRow.NaibuID = usercontext.Komonsaki.NaibuID
+        zaiZandakaPopupRow.Renban = rowCount
+        zaiZandakaPopupRow.NZandakaKamokuNaibuID = kamokuNaibuID
         ' Popup rows are created at account level only, with no subsidiary account.
-        zzpr.SetZandakaHojoKamokuNaibuIDNull()
-        zzpr.LastUpdateUserID = usercontext.User.UserID
+        zaiZandakaPopupRow.SetZandakaHojoKamokuNaibuIDNull()
+        zaiZandakaPopupRow.LastUpdateUserID = usercontext.User.UserID
         ' Now is local server time.
-        zzpr.LastUpdateTime = Now
-        ds.M_ZaiZandakaPopup.Rows.Add(zzpr)
+        zaiZandakaPopupRow.LastUpdateTime = Now
+        ds.M_ZaiZandakaPopup.Rows.Add(zaiZandakaPopupRow)
 
         Return ds
 
