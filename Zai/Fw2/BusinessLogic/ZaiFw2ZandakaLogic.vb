@@ -150,7 +150,7 @@ Public Class ZaiFw2ZandakaLogic
            Dim ret As Fw2.Data.CZaiBumonHojoZandakaData = New Fw2.Data.CZaiBumonHojoZandakaData    '検索結果初期化
            Dim retTemp As Fw2.Data.CZaiBumonHojoZandakaData
            Dim retkaisou As Fw2.Data.CZaiBumonHojoZandakaData
-		Dim rowxSelect As Fw2.Data.CZaiBumonHojoZandakaData.C_ZaiBumonHojoZandakaRow
+		Dim newRow As Fw2.Data.CZaiBumonHojoZandakaData.C_ZaiBumonHojoZandakaRow
            Dim bfBumon As CmmZaiKomonsakiBumonInfoData
            Dim dacBumon As CmmZaiKomonsakiBumonInfoDac
            Dim bumonLogic As ZaiFw2BumonLogic
@@ -181,55 +181,55 @@ Public Class ZaiFw2ZandakaLogic
                            '.merge(2回目以降)を使用すると既存行は保持されてしまうため、自力で行う。
                            '科目コードが一致したら、行は作成せず加算する。
                            If retTemp.C_ZaiBumonHojoZandaka.Count.Equals(0) Then '1件目の場合
-                               Dim fff As Integer
-                               For fff = 0 To retkaisou.C_ZaiBumonHojoZandaka.Count - 1
-                                   rowxSelect = retTemp.C_ZaiBumonHojoZandaka.NewC_ZaiBumonHojoZandakaRow
+                               Dim kaisouIndex As Integer
+                               For kaisouIndex = 0 To retkaisou.C_ZaiBumonHojoZandaka.Count - 1
+                                   newRow = retTemp.C_ZaiBumonHojoZandaka.NewC_ZaiBumonHojoZandakaRow
                                    ' Rows are filed under the requested department's ID, not the
                                    ' child's, so the children's figures appear as that
                                    ' department.
-                                   rowxSelect.BumonNaibuID = zandakaBumonNaibuID(i)
-                                   rowxSelect.KamokuNaibuID = retkaisou.C_ZaiBumonHojoZandaka(fff).KamokuNaibuID
-                                   rowxSelect.HojoNaibuID = retkaisou.C_ZaiBumonHojoZandaka(fff).HojoNaibuID
-                                   rowxSelect.KamokuCode = retkaisou.C_ZaiBumonHojoZandaka(fff).KamokuCode
-                                   rowxSelect.KamokuCodeChar = retkaisou.C_ZaiBumonHojoZandaka(fff).KamokuCodeChar
-                                   rowxSelect.HojoCode = retkaisou.C_ZaiBumonHojoZandaka(fff).HojoCode
-                                   rowxSelect.KamokuHyojiName = retkaisou.C_ZaiBumonHojoZandaka(fff).KamokuHyojiName
-                                   rowxSelect.HojoHyojiName = retkaisou.C_ZaiBumonHojoZandaka(fff).HojoHyojiName
-                                   rowxSelect.KariKashiKbn = retkaisou.C_ZaiBumonHojoZandaka(fff).KariKashiKbn
+                                   newRow.BumonNaibuID = zandakaBumonNaibuID(i)
+                                   newRow.KamokuNaibuID = retkaisou.C_ZaiBumonHojoZandaka(kaisouIndex).KamokuNaibuID
+                                   newRow.HojoNaibuID = retkaisou.C_ZaiBumonHojoZandaka(kaisouIndex).HojoNaibuID
+                                   newRow.KamokuCode = retkaisou.C_ZaiBumonHojoZandaka(kaisouIndex).KamokuCode
+                                   newRow.KamokuCodeChar = retkaisou.C_ZaiBumonHojoZandaka(kaisouIndex).KamokuCodeChar
+                                   newRow.HojoCode = retkaisou.C_ZaiBumonHojoZandaka(kaisouIndex).HojoCode
+                                   newRow.KamokuHyojiName = retkaisou.C_ZaiBumonHojoZandaka(kaisouIndex).KamokuHyojiName
+                                   newRow.HojoHyojiName = retkaisou.C_ZaiBumonHojoZandaka(kaisouIndex).HojoHyojiName
+                                   newRow.KariKashiKbn = retkaisou.C_ZaiBumonHojoZandaka(kaisouIndex).KariKashiKbn
                                    Dim shibori As Integer
                                    ' Column names are built from the month number, 1 to 13, with
                                    ' and without the KessanNashi suffix. Every such column must
                                    ' exist in both tables, or the indexer throws.
                                    For shibori = 1 To 13
-                                       rowxSelect("KarikataHasseiGaku" & CStr(shibori) & "KessanNashi") = retkaisou.C_ZaiBumonHojoZandaka(fff)("KarikataHasseiGaku" & CStr(shibori) & "KessanNashi")
-                                       rowxSelect("KashikataHasseiGaku" & CStr(shibori) & "KessanNashi") = retkaisou.C_ZaiBumonHojoZandaka(fff)("KashikataHasseiGaku" & CStr(shibori) & "KessanNashi")
-                                       rowxSelect("HasseiGaku" & CStr(shibori) & "KessanNashi") = retkaisou.C_ZaiBumonHojoZandaka(fff)("HasseiGaku" & CStr(shibori) & "KessanNashi")
-                                       rowxSelect("Zandaka" & CStr(shibori) & "KessanNashi") = retkaisou.C_ZaiBumonHojoZandaka(fff)("Zandaka" & CStr(shibori) & "KessanNashi")
-                                       rowxSelect("KarikataHasseiGaku" & CStr(shibori)) = retkaisou.C_ZaiBumonHojoZandaka(fff)("KarikataHasseiGaku" & CStr(shibori))
-                                       rowxSelect("KashikataHasseiGaku" & CStr(shibori)) = retkaisou.C_ZaiBumonHojoZandaka(fff)("KashikataHasseiGaku" & CStr(shibori))
-                                       rowxSelect("HasseiGaku" & CStr(shibori)) = retkaisou.C_ZaiBumonHojoZandaka(fff)("HasseiGaku" & CStr(shibori))
-                                       rowxSelect("Zandaka" & CStr(shibori)) = retkaisou.C_ZaiBumonHojoZandaka(fff)("Zandaka" & CStr(shibori))
+                                       newRow("KarikataHasseiGaku" & CStr(shibori) & "KessanNashi") = retkaisou.C_ZaiBumonHojoZandaka(kaisouIndex)("KarikataHasseiGaku" & CStr(shibori) & "KessanNashi")
+                                       newRow("KashikataHasseiGaku" & CStr(shibori) & "KessanNashi") = retkaisou.C_ZaiBumonHojoZandaka(kaisouIndex)("KashikataHasseiGaku" & CStr(shibori) & "KessanNashi")
+                                       newRow("HasseiGaku" & CStr(shibori) & "KessanNashi") = retkaisou.C_ZaiBumonHojoZandaka(kaisouIndex)("HasseiGaku" & CStr(shibori) & "KessanNashi")
+                                       newRow("Zandaka" & CStr(shibori) & "KessanNashi") = retkaisou.C_ZaiBumonHojoZandaka(kaisouIndex)("Zandaka" & CStr(shibori) & "KessanNashi")
+                                       newRow("KarikataHasseiGaku" & CStr(shibori)) = retkaisou.C_ZaiBumonHojoZandaka(kaisouIndex)("KarikataHasseiGaku" & CStr(shibori))
+                                       newRow("KashikataHasseiGaku" & CStr(shibori)) = retkaisou.C_ZaiBumonHojoZandaka(kaisouIndex)("KashikataHasseiGaku" & CStr(shibori))
+                                       newRow("HasseiGaku" & CStr(shibori)) = retkaisou.C_ZaiBumonHojoZandaka(kaisouIndex)("HasseiGaku" & CStr(shibori))
+                                       newRow("Zandaka" & CStr(shibori)) = retkaisou.C_ZaiBumonHojoZandaka(kaisouIndex)("Zandaka" & CStr(shibori))
                                    Next
-                                   retTemp.C_ZaiBumonHojoZandaka.AddC_ZaiBumonHojoZandakaRow(rowxSelect)
+                                   retTemp.C_ZaiBumonHojoZandaka.AddC_ZaiBumonHojoZandakaRow(newRow)
                                Next
                            Else
                                '既存行に一致する行があれば加算
-                               Dim fff As Integer
-                               Dim sa As Integer
-                               For fff = 0 To retkaisou.C_ZaiBumonHojoZandaka.Count - 1
-                                   For sa = 0 To retTemp.C_ZaiBumonHojoZandaka.Count - 1
+                               Dim kaisouIndex As Integer
+                               Dim tempIndex As Integer
+                               For kaisouIndex = 0 To retkaisou.C_ZaiBumonHojoZandaka.Count - 1
+                                   For tempIndex = 0 To retTemp.C_ZaiBumonHojoZandaka.Count - 1
                                        ' Rows are matched on KamokuCode together with HojoCode.
                                        ' Only the Karikata and Kashikata columns are summed here;
                                        ' HasseiGaku and Zandaka are left for the loop below,
                                        ' which derives them from these sums.
-                                       If retTemp.C_ZaiBumonHojoZandaka(sa).KamokuCode.Equals(retkaisou.C_ZaiBumonHojoZandaka(fff).KamokuCode) AndAlso _
-                                           retTemp.C_ZaiBumonHojoZandaka(sa).HojoCode.Equals(retkaisou.C_ZaiBumonHojoZandaka(fff).HojoCode) Then
+                                       If retTemp.C_ZaiBumonHojoZandaka(tempIndex).KamokuCode.Equals(retkaisou.C_ZaiBumonHojoZandaka(kaisouIndex).KamokuCode) AndAlso _
+                                           retTemp.C_ZaiBumonHojoZandaka(tempIndex).HojoCode.Equals(retkaisou.C_ZaiBumonHojoZandaka(kaisouIndex).HojoCode) Then
                                            Dim shibori As Integer
                                            For shibori = 1 To 13
-                                               retTemp.C_ZaiBumonHojoZandaka(sa)("KarikataHasseiGaku" & CStr(shibori) & "KessanNashi") = NullReplace.NDec(retTemp.C_ZaiBumonHojoZandaka(sa)("KarikataHasseiGaku" & CStr(shibori) & "KessanNashi")) + NullReplace.NDec(retkaisou.C_ZaiBumonHojoZandaka(fff)("KarikataHasseiGaku" & CStr(shibori) & "KessanNashi"))
-                                               retTemp.C_ZaiBumonHojoZandaka(sa)("KashikataHasseiGaku" & CStr(shibori) & "KessanNashi") = NullReplace.NDec(retTemp.C_ZaiBumonHojoZandaka(sa)("KashikataHasseiGaku" & CStr(shibori) & "KessanNashi")) + NullReplace.NDec(retkaisou.C_ZaiBumonHojoZandaka(fff)("KashikataHasseiGaku" & CStr(shibori) & "KessanNashi"))
-                                               retTemp.C_ZaiBumonHojoZandaka(sa)("KarikataHasseiGaku" & CStr(shibori)) = NullReplace.NDec(retTemp.C_ZaiBumonHojoZandaka(sa)("KarikataHasseiGaku" & CStr(shibori))) + NullReplace.NDec(retkaisou.C_ZaiBumonHojoZandaka(fff)("KarikataHasseiGaku" & CStr(shibori)))
-                                               retTemp.C_ZaiBumonHojoZandaka(sa)("KashikataHasseiGaku" & CStr(shibori)) = NullReplace.NDec(retTemp.C_ZaiBumonHojoZandaka(sa)("KashikataHasseiGaku" & CStr(shibori))) + NullReplace.NDec(retkaisou.C_ZaiBumonHojoZandaka(fff)("KashikataHasseiGaku" & CStr(shibori)))
+                                               retTemp.C_ZaiBumonHojoZandaka(tempIndex)("KarikataHasseiGaku" & CStr(shibori) & "KessanNashi") = NullReplace.NDec(retTemp.C_ZaiBumonHojoZandaka(tempIndex)("KarikataHasseiGaku" & CStr(shibori) & "KessanNashi")) + NullReplace.NDec(retkaisou.C_ZaiBumonHojoZandaka(kaisouIndex)("KarikataHasseiGaku" & CStr(shibori) & "KessanNashi"))
+                                               retTemp.C_ZaiBumonHojoZandaka(tempIndex)("KashikataHasseiGaku" & CStr(shibori) & "KessanNashi") = NullReplace.NDec(retTemp.C_ZaiBumonHojoZandaka(tempIndex)("KashikataHasseiGaku" & CStr(shibori) & "KessanNashi")) + NullReplace.NDec(retkaisou.C_ZaiBumonHojoZandaka(kaisouIndex)("KashikataHasseiGaku" & CStr(shibori) & "KessanNashi"))
+                                               retTemp.C_ZaiBumonHojoZandaka(tempIndex)("KarikataHasseiGaku" & CStr(shibori)) = NullReplace.NDec(retTemp.C_ZaiBumonHojoZandaka(tempIndex)("KarikataHasseiGaku" & CStr(shibori))) + NullReplace.NDec(retkaisou.C_ZaiBumonHojoZandaka(kaisouIndex)("KarikataHasseiGaku" & CStr(shibori)))
+                                               retTemp.C_ZaiBumonHojoZandaka(tempIndex)("KashikataHasseiGaku" & CStr(shibori)) = NullReplace.NDec(retTemp.C_ZaiBumonHojoZandaka(tempIndex)("KashikataHasseiGaku" & CStr(shibori))) + NullReplace.NDec(retkaisou.C_ZaiBumonHojoZandaka(kaisouIndex)("KashikataHasseiGaku" & CStr(shibori)))
                                            Next
                                        End If
                                    Next
@@ -247,7 +247,7 @@ Public Class ZaiFw2ZandakaLogic
            '貸借区分と計算式起動区分で、発生額・残高を再計算する
            '部門計＝科目計となるので、同じ計算を行う必要がある。
            Dim bfGaku As Decimal = 0
-           Dim bfHoeRow As Fw2.Data.CZaiBumonHojoZandakaData.C_ZaiBumonHojoZandakaRow
+           Dim bumonHojoZandakaRow As Fw2.Data.CZaiBumonHojoZandakaData.C_ZaiBumonHojoZandakaRow
            ' Derived for every row, including rows read directly, so the figures follow one rule.
            ' With KariKashiKbn "0", HasseiGaku is Karikata minus Kashikata; with "1", it is
            ' Kashikata minus Karikata. Month 1's Zandaka equals its HasseiGaku, and each later
@@ -255,41 +255,41 @@ Public Class ZaiFw2ZandakaLogic
            ' month 1 Karikata 100 and Kashikata 30 give 70 and Zandaka 70; month 2 Karikata 50
            ' and Kashikata 0 give 50 and Zandaka 120.
            For i = 0 To ret.C_ZaiBumonHojoZandaka.Count - 1
-               bfHoeRow = ret.C_ZaiBumonHojoZandaka(i)
-               If bfHoeRow.KariKashiKbn.Equals("0") Then
-                   bfGaku = NullReplace.NDec(bfHoeRow.KarikataHasseiGaku1KessanNashi) - NullReplace.NDec(bfHoeRow.KashikataHasseiGaku1KessanNashi)
-               ElseIf bfHoeRow.KariKashiKbn.Equals("1") Then
-                   bfGaku = NullReplace.NDec(bfHoeRow.KashikataHasseiGaku1KessanNashi) - NullReplace.NDec(bfHoeRow.KarikataHasseiGaku1KessanNashi)
+               bumonHojoZandakaRow = ret.C_ZaiBumonHojoZandaka(i)
+               If bumonHojoZandakaRow.KariKashiKbn.Equals("0") Then
+                   bfGaku = NullReplace.NDec(bumonHojoZandakaRow.KarikataHasseiGaku1KessanNashi) - NullReplace.NDec(bumonHojoZandakaRow.KashikataHasseiGaku1KessanNashi)
+               ElseIf bumonHojoZandakaRow.KariKashiKbn.Equals("1") Then
+                   bfGaku = NullReplace.NDec(bumonHojoZandakaRow.KashikataHasseiGaku1KessanNashi) - NullReplace.NDec(bumonHojoZandakaRow.KarikataHasseiGaku1KessanNashi)
                End If
-               bfHoeRow.HasseiGaku1KessanNashi = bfGaku
-               bfHoeRow.Zandaka1KessanNashi = bfGaku
+               bumonHojoZandakaRow.HasseiGaku1KessanNashi = bfGaku
+               bumonHojoZandakaRow.Zandaka1KessanNashi = bfGaku
                For j = 2 To 13
-                   bfHoeRow("KarikataHasseiGaku" & j & "KessanNashi") = bfHoeRow("KarikataHasseiGaku" & j & "KessanNashi")
-                   If bfHoeRow.KariKashiKbn.Equals("0") Then
-                       bfGaku = NullReplace.NDec(bfHoeRow("KarikataHasseiGaku" & j & "KessanNashi")) - NullReplace.NDec(bfHoeRow("KashikataHasseiGaku" & j & "KessanNashi"))
-                   ElseIf bfHoeRow.KariKashiKbn.Equals("1") Then
-                       bfGaku = NullReplace.NDec(bfHoeRow("KashikataHasseiGaku" & j & "KessanNashi")) - NullReplace.NDec(bfHoeRow("KarikataHasseiGaku" & j & "KessanNashi"))
+                   bumonHojoZandakaRow("KarikataHasseiGaku" & j & "KessanNashi") = bumonHojoZandakaRow("KarikataHasseiGaku" & j & "KessanNashi")
+                   If bumonHojoZandakaRow.KariKashiKbn.Equals("0") Then
+                       bfGaku = NullReplace.NDec(bumonHojoZandakaRow("KarikataHasseiGaku" & j & "KessanNashi")) - NullReplace.NDec(bumonHojoZandakaRow("KashikataHasseiGaku" & j & "KessanNashi"))
+                   ElseIf bumonHojoZandakaRow.KariKashiKbn.Equals("1") Then
+                       bfGaku = NullReplace.NDec(bumonHojoZandakaRow("KashikataHasseiGaku" & j & "KessanNashi")) - NullReplace.NDec(bumonHojoZandakaRow("KarikataHasseiGaku" & j & "KessanNashi"))
                    End If
-                   bfHoeRow("HasseiGaku" & j & "KessanNashi") = bfGaku
-                   bfHoeRow("Zandaka" & j & "KessanNashi") = bfGaku + NullReplace.NDec(bfHoeRow("Zandaka" & (j - 1) & "KessanNashi"))
+                   bumonHojoZandakaRow("HasseiGaku" & j & "KessanNashi") = bfGaku
+                   bumonHojoZandakaRow("Zandaka" & j & "KessanNashi") = bfGaku + NullReplace.NDec(bumonHojoZandakaRow("Zandaka" & (j - 1) & "KessanNashi"))
                Next
                ' Same derivation for the columns without the KessanNashi suffix; the two sets are
                ' computed independently of each other.
-               If bfHoeRow.KariKashiKbn.Equals("0") Then
-                   bfGaku = NullReplace.NDec(bfHoeRow.KarikataHasseiGaku1) - NullReplace.NDec(bfHoeRow.KashikataHasseiGaku1)
-               ElseIf bfHoeRow.KariKashiKbn.Equals("1") Then
-                   bfGaku = NullReplace.NDec(bfHoeRow.KashikataHasseiGaku1) - NullReplace.NDec(bfHoeRow.KarikataHasseiGaku1)
+               If bumonHojoZandakaRow.KariKashiKbn.Equals("0") Then
+                   bfGaku = NullReplace.NDec(bumonHojoZandakaRow.KarikataHasseiGaku1) - NullReplace.NDec(bumonHojoZandakaRow.KashikataHasseiGaku1)
+               ElseIf bumonHojoZandakaRow.KariKashiKbn.Equals("1") Then
+                   bfGaku = NullReplace.NDec(bumonHojoZandakaRow.KashikataHasseiGaku1) - NullReplace.NDec(bumonHojoZandakaRow.KarikataHasseiGaku1)
                End If
-               bfHoeRow.HasseiGaku1 = bfGaku
-               bfHoeRow.Zandaka1 = bfGaku
+               bumonHojoZandakaRow.HasseiGaku1 = bfGaku
+               bumonHojoZandakaRow.Zandaka1 = bfGaku
                For j = 2 To 13
-                   If bfHoeRow.KariKashiKbn.Equals("0") Then
-                       bfGaku = NullReplace.NDec(bfHoeRow("KarikataHasseiGaku" & j)) - NullReplace.NDec(bfHoeRow("KashikataHasseiGaku" & j))
-                   ElseIf bfHoeRow.KariKashiKbn.Equals("1") Then
-                       bfGaku = NullReplace.NDec(bfHoeRow("KashikataHasseiGaku" & j)) - NullReplace.NDec(bfHoeRow("KarikataHasseiGaku" & j))
+                   If bumonHojoZandakaRow.KariKashiKbn.Equals("0") Then
+                       bfGaku = NullReplace.NDec(bumonHojoZandakaRow("KarikataHasseiGaku" & j)) - NullReplace.NDec(bumonHojoZandakaRow("KashikataHasseiGaku" & j))
+                   ElseIf bumonHojoZandakaRow.KariKashiKbn.Equals("1") Then
+                       bfGaku = NullReplace.NDec(bumonHojoZandakaRow("KashikataHasseiGaku" & j)) - NullReplace.NDec(bumonHojoZandakaRow("KarikataHasseiGaku" & j))
                    End If
-                   bfHoeRow("HasseiGaku" & j) = bfGaku
-                   bfHoeRow("Zandaka" & j) = bfGaku + NullReplace.NDec(bfHoeRow("Zandaka" & (j - 1)))
+                   bumonHojoZandakaRow("HasseiGaku" & j) = bfGaku
+                   bumonHojoZandakaRow("Zandaka" & j) = bfGaku + NullReplace.NDec(bumonHojoZandakaRow("Zandaka" & (j - 1)))
                Next
            Next
 		Return ret
@@ -682,19 +682,19 @@ Public Class ZaiFw2ZandakaLogic
                    bogokeiShuukeiRowx.SeifuKbn = bogokeiShuukeiRow.SeifuKbn
                    bogokeiShuukeiRowx.ShukeisakiNaibuID = bogokeiShuukeiRow.ShukeisakiNaibuID
 
-                   For rsc As Integer = 1 To 13
-                       bogokeiShuukeiRowx("KarikataHasseiGaku" & rsc & "KessanNashi") = bogokeiShuukeiRow("KarikataHasseiGaku" & rsc & "KessanNashi")
-                       bogokeiShuukeiRowx("KashikataHasseiGaku" & rsc & "KessanNashi") = bogokeiShuukeiRow("KashikataHasseiGaku" & rsc & "KessanNashi")
-                       bogokeiShuukeiRowx("HasseiGaku" & rsc & "KessanNashi") = bogokeiShuukeiRow("HasseiGaku" & rsc & "KessanNashi")
-                       bogokeiShuukeiRowx("Zandaka" & rsc & "KessanNashi") = bogokeiShuukeiRow("Zandaka" & rsc & "KessanNashi")
-                       bogokeiShuukeiRowx("HaifuHasseiGaku" & rsc & "KessanNashi") = bogokeiShuukeiRow("HaifuHasseiGaku" & rsc & "KessanNashi")
-                       bogokeiShuukeiRowx("HaifuRuikeiGaku" & rsc & "KessanNashi") = bogokeiShuukeiRow("HaifuRuikeiGaku" & rsc & "KessanNashi")
-                       bogokeiShuukeiRowx("KarikataHasseiGaku" & rsc) = bogokeiShuukeiRow("KarikataHasseiGaku" & rsc)
-                       bogokeiShuukeiRowx("KashikataHasseiGaku" & rsc) = bogokeiShuukeiRow("KashikataHasseiGaku" & rsc)
-                       bogokeiShuukeiRowx("HasseiGaku" & rsc) = bogokeiShuukeiRow("HasseiGaku" & rsc)
-                       bogokeiShuukeiRowx("Zandaka" & rsc) = bogokeiShuukeiRow("Zandaka" & rsc)
-                       bogokeiShuukeiRowx("HaifuHasseiGaku" & rsc) = bogokeiShuukeiRow("HaifuHasseiGaku" & rsc)
-                       bogokeiShuukeiRowx("HaifuRuikeiGaku" & rsc) = bogokeiShuukeiRow("HaifuRuikeiGaku" & rsc)
+                   For tsuki As Integer = 1 To 13
+                       bogokeiShuukeiRowx("KarikataHasseiGaku" & tsuki & "KessanNashi") = bogokeiShuukeiRow("KarikataHasseiGaku" & tsuki & "KessanNashi")
+                       bogokeiShuukeiRowx("KashikataHasseiGaku" & tsuki & "KessanNashi") = bogokeiShuukeiRow("KashikataHasseiGaku" & tsuki & "KessanNashi")
+                       bogokeiShuukeiRowx("HasseiGaku" & tsuki & "KessanNashi") = bogokeiShuukeiRow("HasseiGaku" & tsuki & "KessanNashi")
+                       bogokeiShuukeiRowx("Zandaka" & tsuki & "KessanNashi") = bogokeiShuukeiRow("Zandaka" & tsuki & "KessanNashi")
+                       bogokeiShuukeiRowx("HaifuHasseiGaku" & tsuki & "KessanNashi") = bogokeiShuukeiRow("HaifuHasseiGaku" & tsuki & "KessanNashi")
+                       bogokeiShuukeiRowx("HaifuRuikeiGaku" & tsuki & "KessanNashi") = bogokeiShuukeiRow("HaifuRuikeiGaku" & tsuki & "KessanNashi")
+                       bogokeiShuukeiRowx("KarikataHasseiGaku" & tsuki) = bogokeiShuukeiRow("KarikataHasseiGaku" & tsuki)
+                       bogokeiShuukeiRowx("KashikataHasseiGaku" & tsuki) = bogokeiShuukeiRow("KashikataHasseiGaku" & tsuki)
+                       bogokeiShuukeiRowx("HasseiGaku" & tsuki) = bogokeiShuukeiRow("HasseiGaku" & tsuki)
+                       bogokeiShuukeiRowx("Zandaka" & tsuki) = bogokeiShuukeiRow("Zandaka" & tsuki)
+                       bogokeiShuukeiRowx("HaifuHasseiGaku" & tsuki) = bogokeiShuukeiRow("HaifuHasseiGaku" & tsuki)
+                       bogokeiShuukeiRowx("HaifuRuikeiGaku" & tsuki) = bogokeiShuukeiRow("HaifuRuikeiGaku" & tsuki)
                    Next
 
                    ret.C_ZaiBumonGokeiZandaka.AddC_ZaiBumonGokeiZandakaRow(bogokeiShuukeiRowx)
