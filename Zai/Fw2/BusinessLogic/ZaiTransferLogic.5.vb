@@ -51,7 +51,7 @@ Partial Public Class ZaiTransferLogic
             Dim Rows As DataRow()
             Dim newRow As Zai.Fw.Data.ZaiBumonKamokuZandakaData.M_ZaiBumonKamokuZandakaRow
             Dim oldRows As DataRow()
-            Dim faultInsert As String
+            Dim strFilter As String
             Dim oldRow As Zai.Fw.Data.ZaiBumonKamokuZandakaData.M_ZaiBumonKamokuZandakaRow
             Dim sameRows As DataRow()
             Dim sameRow As Zai.Fw.Data.ZaiBumonKamokuZandakaData.M_ZaiBumonKamokuZandakaRow
@@ -126,10 +126,10 @@ Partial Public Class ZaiTransferLogic
                         '   移行済みの場合、何もすることがない
                         '   移行してない場合、次の年度のレコードが存在であれば、それを参照、
                         '   今の場合、新しいレコードを生成してください。
-                        faultInsert = String.Format("BumonNaibuID={0} AND KamokuNaibuId={1} AND KiKbn='{2}'", oldRow.BumonNaibuID, oldRow.KamokuNaibuID, CInt(oldRow.KiKbn) + 1)
+                        strFilter = String.Format("BumonNaibuID={0} AND KamokuNaibuId={1} AND KiKbn='{2}'", oldRow.BumonNaibuID, oldRow.KamokuNaibuID, CInt(oldRow.KiKbn) + 1)
                         ' Rows added here are not in the Rows array, so they are not shifted
                         ' in this pass. KiKbn must hold digits for CInt to succeed.
-                        sameRows = .M_ZaiBumonKamokuZandaka.Select(faultInsert)
+                        sameRows = .M_ZaiBumonKamokuZandaka.Select(strFilter)
                         If 0 = sameRows.Length Then
                             newRow = .M_ZaiBumonKamokuZandaka.NewM_ZaiBumonKamokuZandakaRow()
                             newRow.JimushoID = oldRow.JimushoID
@@ -170,8 +170,8 @@ Partial Public Class ZaiTransferLogic
 
                     '確定額or暫定額がない場合、NULLを設定
                     If "2" <= oldRow.KiKbn Then
-                        faultInsert = String.Format("BumonNaibuID={0} AND KamokuNaibuID={1} AND KiKbn='{2}'", oldRow("BumonNaibuID"), oldRow("KamokuNaibuID"), CInt(oldRow.KiKbn) - 1)
-                        If 0 = .M_ZaiBumonKamokuZandaka.Select(faultInsert).Length Then
+                        strFilter = String.Format("BumonNaibuID={0} AND KamokuNaibuID={1} AND KiKbn='{2}'", oldRow("BumonNaibuID"), oldRow("KamokuNaibuID"), CInt(oldRow.KiKbn) - 1)
+                        If 0 = .M_ZaiBumonKamokuZandaka.Select(strFilter).Length Then
                             ' No row with KiKbn one lower exists for this key, so nothing will
                             ' fill the tail. With zure = 3, months 10, 11 and 12 are set to
                             ' null instead of keeping earlier amounts. The lookup still finds
@@ -219,7 +219,7 @@ Partial Public Class ZaiTransferLogic
             Dim Rows As DataRow()
             Dim newRow As Zai.Fw.Data.ZaiBumonHaifuHasseiData.M_ZaiBumonHaifuHasseiRow
             Dim oldRows As DataRow()
-            Dim faultInsert As String
+            Dim strFilter As String
             Dim oldRow As Zai.Fw.Data.ZaiBumonHaifuHasseiData.M_ZaiBumonHaifuHasseiRow
             Dim sameRows As DataRow()
             Dim sameRows2 As DataRow()
@@ -283,8 +283,8 @@ Partial Public Class ZaiTransferLogic
                         '   移行済みの場合、何もすることがない
                         '   移行してない場合、次の年度のレコードが存在であれば、それを参照、
                         '   今の場合、新しいレコードを生成してください。
-                        faultInsert = String.Format("KyotsuhiBumonNaibuID = {0} AND BumonNaibuID={1} AND KamokuNaibuId={2} AND KiKbn='{3}'", oldRow.KyotsuhiBumonNaibuID, oldRow.BumonNaibuID, oldRow.KamokuNaibuID, CInt(oldRow.KiKbn) + 1)
-                        sameRows = .M_ZaiBumonHaifuHassei.Select(faultInsert)
+                        strFilter = String.Format("KyotsuhiBumonNaibuID = {0} AND BumonNaibuID={1} AND KamokuNaibuId={2} AND KiKbn='{3}'", oldRow.KyotsuhiBumonNaibuID, oldRow.BumonNaibuID, oldRow.KamokuNaibuID, CInt(oldRow.KiKbn) + 1)
+                        sameRows = .M_ZaiBumonHaifuHassei.Select(strFilter)
                         If 0 = sameRows.Length Then
                             newRow = .M_ZaiBumonHaifuHassei.NewM_ZaiBumonHaifuHasseiRow()
                             newRow.JimushoID = oldRow.JimushoID
@@ -317,8 +317,8 @@ Partial Public Class ZaiTransferLogic
 
                     '確定額or暫定額がない場合、NULLを設定
                     If "2" <= oldRow.KiKbn Then
-                        faultInsert = String.Format("KyotsuhiBumonNaibuID={0} AND BumonNaibuID={1} AND KamokuNaibuID={2} AND KiKbn='{3}'", oldRow("KyotsuhiBumonNaibuID"), oldRow("BumonNaibuID"), oldRow("KamokuNaibuID"), CInt(oldRow.KiKbn) - 1)
-                        If 0 = .M_ZaiBumonHaifuHassei.Select(faultInsert).Length Then
+                        strFilter = String.Format("KyotsuhiBumonNaibuID={0} AND BumonNaibuID={1} AND KamokuNaibuID={2} AND KiKbn='{3}'", oldRow("KyotsuhiBumonNaibuID"), oldRow("BumonNaibuID"), oldRow("KamokuNaibuID"), CInt(oldRow.KiKbn) - 1)
+                        If 0 = .M_ZaiBumonHaifuHassei.Select(strFilter).Length Then
                             For j = 13 - zure To 12
                                 oldRow(String.Format("HaifuHasseiGaku{0}", j)) = DBNull.Value
                                 oldRow(String.Format("HaifuHasseiGaku{0}KessanNashi", j)) = DBNull.Value
