@@ -34,7 +34,7 @@ Public Class ZaiFw2VChohyoOrderGenponExDac
         '履歴：9.1.2
         'H230703:日付（YYYY/MM/DD）:消費税5%10%対応
         Dim sql As StringBuilder
-        Dim daccda As DacBase.ParameterCollection
+        Dim paramCollection As DacBase.ParameterCollection
 
         sql = New StringBuilder
         ' Both dates come from all M_ZaiSeikyuKbnInfo rows with ControlKbn '2' or '3': the
@@ -161,16 +161,16 @@ Public Class ZaiFw2VChohyoOrderGenponExDac
 
         ' Only these two values are bound; the two SeikyuKbn dates are declared and set inside the
         ' batch itself.
-        daccda = New DacBase.ParameterCollection
-        daccda.Add("@JimushoID", jimushoID)
-        daccda.Add("@KamokuTaikeiNaibuID", kamokuTaikeiNaibuID)
+        paramCollection = New DacBase.ParameterCollection
+        paramCollection.Add("@JimushoID", jimushoID)
+        paramCollection.Add("@KamokuTaikeiNaibuID", kamokuTaikeiNaibuID)
 
         ' With no connection the base class connects itself; otherwise the given connection and
         ' transaction are used.
         If con Is Nothing Then
-            Return ExecSelect(sql.ToString, daccda, AddressOf GetZaiKanjoKamokuOutputData, DataVersion)
+            Return ExecSelect(sql.ToString, paramCollection, AddressOf GetZaiKanjoKamokuOutputData, DataVersion)
         Else
-            Return ExecSelect(con, trans, sql.ToString, daccda, AddressOf GetZaiKanjoKamokuOutputData, DataVersion)
+            Return ExecSelect(con, trans, sql.ToString, paramCollection, AddressOf GetZaiKanjoKamokuOutputData, DataVersion)
         End If
 
     End Function

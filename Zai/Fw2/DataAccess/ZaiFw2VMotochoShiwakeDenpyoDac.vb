@@ -36,7 +36,7 @@ Public Class ZaiFw2VMotochoShiwakeDenpyoDac
         ' BY follows, it must end with a space so the keyword does not run into it. orderByFlg
         ' True leaves the rows unordered.
         Dim sql As StringBuilder
-        Dim daccda As DacBase.ParameterCollection
+        Dim paramCollection As DacBase.ParameterCollection
 
         sql = New StringBuilder
         sql.Append("SELECT * ")
@@ -58,16 +58,16 @@ Public Class ZaiFw2VMotochoShiwakeDenpyoDac
         Dim sqlstr As String
         sqlstr = sql.ToString()
 
-        daccda = New DacBase.ParameterCollection
-        daccda.Add("@JimushoID", userContext.JimushoID)
-        daccda.Add("@NaibuID", userContext.Komonsaki.NaibuID)
+        paramCollection = New DacBase.ParameterCollection
+        paramCollection.Add("@JimushoID", userContext.JimushoID)
+        paramCollection.Add("@NaibuID", userContext.Komonsaki.NaibuID)
 
         If con Is Nothing Then
             '接続オブジェクトが渡されない時は、自身で接続処理を行う
-            Return ExecSelect(sqlstr, daccda, AddressOf GetCZaiMotochoShiwakeDenpyo, DataVersion)
+            Return ExecSelect(sqlstr, paramCollection, AddressOf GetCZaiMotochoShiwakeDenpyo, DataVersion)
         Else
             '接続オブジェクトが渡された時は、その接続オブジェクトを使用する
-            Return ExecSelect(con, trans, sqlstr, daccda, AddressOf GetCZaiMotochoShiwakeDenpyo, DataVersion)
+            Return ExecSelect(con, trans, sqlstr, paramCollection, AddressOf GetCZaiMotochoShiwakeDenpyo, DataVersion)
         End If
     End Function
 

@@ -61,13 +61,13 @@ Public Class ZaiFw2VShiwakeDenpyoDac
         ' inclusive at both ends because of BETWEEN. Rows are also limited to one office and
         ' client and to the requested delete flag.
         Dim ptrSql As String
-        Dim daccda As DacBase.ParameterCollection
-        Dim kensTemp As Integer
+        Dim paramCollection As DacBase.ParameterCollection
+        Dim deleteKbnValue As Integer
 
-        kensTemp = 0
+        deleteKbnValue = 0
         ' The flag is bound as an integer: True gives 1, False gives 0.
         If deleteKbn = True Then
-            kensTemp = 1
+            deleteKbnValue = 1
         End If
 
         ' The trailing space lets the optional KessanKbn clause be appended directly.
@@ -85,12 +85,12 @@ Public Class ZaiFw2VShiwakeDenpyoDac
         End If
 
         ' パラメータにパラメータ値を設定
-        daccda = New DacBase.ParameterCollection()
-        daccda.Add("@jimushoID", jimushoID)
-        daccda.Add("@naibuID", naibuID)
-        daccda.Add("@denpyoDateFrom", denpyoDateFrom)
-        daccda.Add("@denpyoDateTo", denpyoDateTo)
-        daccda.Add("@deleteKbnParam", kensTemp)
+        paramCollection = New DacBase.ParameterCollection()
+        paramCollection.Add("@jimushoID", jimushoID)
+        paramCollection.Add("@naibuID", naibuID)
+        paramCollection.Add("@denpyoDateFrom", denpyoDateFrom)
+        paramCollection.Add("@denpyoDateTo", denpyoDateTo)
+        paramCollection.Add("@deleteKbnParam", deleteKbnValue)
 
 
         ' With no connection the base class connects itself; otherwise the given connection and
@@ -99,7 +99,7 @@ Public Class ZaiFw2VShiwakeDenpyoDac
             ' 接続オブジェクトが渡されない時は、自身で接続処理を行う
             SelectInfoFw2DenpyoDateDeleteKbn = ExecSelect( _
                     ptrSql, _
-                    daccda, _
+                    paramCollection, _
                     AddressOf GetVZaiShiwakeDenpyoData, _
                     dataVersion)
         Else
@@ -108,7 +108,7 @@ Public Class ZaiFw2VShiwakeDenpyoDac
                     con, _
                     trans, _
                     ptrSql, _
-                    daccda, _
+                    paramCollection, _
                     AddressOf GetVZaiShiwakeDenpyoData,
                     dataVersion)
         End If

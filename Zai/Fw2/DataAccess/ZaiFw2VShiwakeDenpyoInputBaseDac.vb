@@ -81,39 +81,39 @@ Public Class ZaiFw2VShiwakeDenpyoInputBaseDac
         ' Counts journal search hits with the caller-built query. Every parameter below is bound
         ' whether or not the query names it, so the query's parameter names must match these
         ' exactly. The first column of the first row is converted with CInt.
-        Dim daccda As DacBase.ParameterCollection
+        Dim paramCollection As DacBase.ParameterCollection
 
-        daccda = New DacBase.ParameterCollection
-        daccda.Add("@denpyoNumberFrom", NInt(denpyoNumberFrom))
-        daccda.Add("@denpyoNumberTo", NInt(denpyoNumberTo))
+        paramCollection = New DacBase.ParameterCollection
+        paramCollection.Add("@denpyoNumberFrom", NInt(denpyoNumberFrom))
+        paramCollection.Add("@denpyoNumberTo", NInt(denpyoNumberTo))
         ' A missing amount bound becomes DBNull.Value, so the query can test the open end with IS
         ' NULL.
-        daccda.Add("@kingakuFrom", If(kingakuFrom Is Nothing, DBNull.Value, kingakuFrom))
-        daccda.Add("@kIngakuTo", If(kingakuTo Is Nothing, DBNull.Value, kingakuTo))
+        paramCollection.Add("@kingakuFrom", If(kingakuFrom Is Nothing, DBNull.Value, kingakuFrom))
+        paramCollection.Add("@kIngakuTo", If(kingakuTo Is Nothing, DBNull.Value, kingakuTo))
 
-        daccda.Add("@tekiyo1", NStr(tekiyo1))
-        daccda.Add("@tekiyo2", NStr(tekiyo2))
-        daccda.Add("@tekiyo3", NStr(tekiyo3))
-        daccda.Add("@bumonCodeFrom", NStr(bumonCodeFrom))
-        daccda.Add("@bumonCodeTo", NStr(bumonCodeTo))
+        paramCollection.Add("@tekiyo1", NStr(tekiyo1))
+        paramCollection.Add("@tekiyo2", NStr(tekiyo2))
+        paramCollection.Add("@tekiyo3", NStr(tekiyo3))
+        paramCollection.Add("@bumonCodeFrom", NStr(bumonCodeFrom))
+        paramCollection.Add("@bumonCodeTo", NStr(bumonCodeTo))
 
-        daccda.Add("@inputKbn", NStr(inputKbn))
-        daccda.Add("@zeiritsuKbn", NStr(zeiritsuKbn))
-        daccda.Add("@kazeiKbnFrom", NInt(kazeiKbnFrom))
-        daccda.Add("@kazeiKbnTo", NInt(kazeiKbnTo))
-        daccda.Add("@seikyuKbn", NStr(seikyuKbn))
-        daccda.Add("@kakuninMarkNaibuID", NInt(kakuninMarkNaibuID))
+        paramCollection.Add("@inputKbn", NStr(inputKbn))
+        paramCollection.Add("@zeiritsuKbn", NStr(zeiritsuKbn))
+        paramCollection.Add("@kazeiKbnFrom", NInt(kazeiKbnFrom))
+        paramCollection.Add("@kazeiKbnTo", NInt(kazeiKbnTo))
+        paramCollection.Add("@seikyuKbn", NStr(seikyuKbn))
+        paramCollection.Add("@kakuninMarkNaibuID", NInt(kakuninMarkNaibuID))
 
-        daccda.Add("@fusenColorKbn", NStr(fusenColorKbn))
-        daccda.Add("@fusenText", NStr(fusenText))
-        daccda.Add("@jimushoID", jimushoID)
-        daccda.Add("@naibuID", naibuID)
+        paramCollection.Add("@fusenColorKbn", NStr(fusenColorKbn))
+        paramCollection.Add("@fusenText", NStr(fusenText))
+        paramCollection.Add("@jimushoID", jimushoID)
+        paramCollection.Add("@naibuID", naibuID)
 
         If con Is Nothing Then
             '接続オブジェクトが渡されない時は、自身で接続処理を行う
-            Return CInt(ExecScalar(query, daccda, dataVersion))
+            Return CInt(ExecScalar(query, paramCollection, dataVersion))
         Else
-            Return CInt(ExecScalar(con, trans, query, daccda, dataVersion))
+            Return CInt(ExecScalar(con, trans, query, paramCollection, dataVersion))
         End If
 
 
@@ -129,11 +129,11 @@ Public Class ZaiFw2VShiwakeDenpyoInputBaseDac
                     Optional ByVal dataVersion As Integer = 0) As DataSet
 
         ' パラメータにパラメータ値を設定
-        Dim daccda As DacBase.ParameterCollection
-        daccda = New DacBase.ParameterCollection()
-        daccda.Add("@jimushoID", jimushoID)
-        daccda.Add("@naibuID", naibuID)
-        daccda.Add("@tantoshaID", tantoshaID)
+        Dim paramCollection As DacBase.ParameterCollection
+        paramCollection = New DacBase.ParameterCollection()
+        paramCollection.Add("@jimushoID", jimushoID)
+        paramCollection.Add("@naibuID", naibuID)
+        paramCollection.Add("@tantoshaID", tantoshaID)
 
         ' With no connection the base class connects itself; otherwise the given connection and
         ' transaction are used.
@@ -141,7 +141,7 @@ Public Class ZaiFw2VShiwakeDenpyoInputBaseDac
             ' 接続オブジェクトが渡されない時は、自身で接続処理を行う
             Return ExecSelect( _
                     sql, _
-                    daccda, _
+                    paramCollection, _
                     AddressOf GetCZaiShiwakeSearchKekkaInfoData, dataVersion)
         Else
             ' 接続オブジェクトが渡された時は、その接続オブジェクトを使用する
@@ -149,7 +149,7 @@ Public Class ZaiFw2VShiwakeDenpyoInputBaseDac
                     con, _
                     trans, _
                     sql, _
-                    daccda, _
+                    paramCollection, _
                     AddressOf GetCZaiShiwakeSearchKekkaInfoData, dataVersion)
         End If
 
