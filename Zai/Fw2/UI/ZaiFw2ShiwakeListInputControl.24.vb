@@ -81,7 +81,7 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
                 ' The entry is every row sharing the key, including rows whose ImportFlg is
                 ' False, so one flagged row brings in the whole entry, ordered by RowKey
                 ' before writing.
-                Dim annaiShiwakeRows = ShiwakeData.C_ZaiShiwakeListInputControlUse.Where(
+                Dim denpyoShiwakeRows = ShiwakeData.C_ZaiShiwakeListInputControlUse.Where(
                     Function(x)
                         Return x.UniqueKey = shiwakeUseRow.UniqueKey
                     End Function
@@ -91,14 +91,14 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
                     End Function
                 ).ToArray
 
-                If annaiShiwakeRows.Count = 0 Then Continue For
+                If denpyoShiwakeRows.Count = 0 Then Continue For
 
                 ' The receipt's image hash is written with the entry; the bulk import passes
                 ' Nothing instead.
                 Dim imageAnalysisInstructDataOp = ImageAnalysisInstructData(shiwakeUseRow.FileName)
                 Dim writeResult As shiwakeWriteResultInfo = Nothing
 
-                writeResult = WriteShiwakeMeisai(annaiShiwakeRows,
+                writeResult = WriteShiwakeMeisai(denpyoShiwakeRows,
                                                  imageAnalysisInstructDataOp.ImageHash,
                                                  shiwakeUseRow.UniqueKey,
                                                  shiwakeToCreateData,
@@ -106,7 +106,7 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
 
                 ' All rows of an entry get the same status from one write result, so an entry
                 ' is marked entirely done or entirely failed.
-                For Each shiwakeRow In annaiShiwakeRows
+                For Each shiwakeRow In denpyoShiwakeRows
 
                     If writeResult.IsError Then
                         shiwakeRow.Status = "取込エラー"
@@ -126,7 +126,7 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
                 counters.ErrorCount = counters.ErrorCount + writeResult.ErrorCount
                 counters.DeleteCount = counters.DeleteCount + writeResult.DeleteCount
 
-                frmProgress.Value += annaiShiwakeRows.Count
+                frmProgress.Value += denpyoShiwakeRows.Count
 
             Next
 
@@ -191,9 +191,9 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
             For idx As Integer = ShiwakeData.C_ZaiShiwakeListInputControlUse.Rows.Count - 1 To 0 Step -1
                 ' This pass also runs backward, for the same index reason as the first removal
                 ' loop.
-                Dim shiwakeUseFuro = ShiwakeData.C_ZaiShiwakeListInputControlUse(idx)
-                If deleteUnqKeyList.Contains(shiwakeUseFuro.UniqueKey) = True Then
-                    ShiwakeData.C_ZaiShiwakeListInputControlUse.Rows.Remove(shiwakeUseFuro)
+                Dim shiwakeUse = ShiwakeData.C_ZaiShiwakeListInputControlUse(idx)
+                If deleteUnqKeyList.Contains(shiwakeUse.UniqueKey) = True Then
+                    ShiwakeData.C_ZaiShiwakeListInputControlUse.Rows.Remove(shiwakeUse)
                 End If
             Next
 
@@ -277,7 +277,7 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
 
                 ' Here the entry's rows are ordered by GroupIndex1 and then GroupIndex2
                 ' instead of RowKey.
-                Dim annaiShiwakeRows = ShiwakeData.C_ZaiShiwakeListInputControlUse.Where(
+                Dim denpyoShiwakeRows = ShiwakeData.C_ZaiShiwakeListInputControlUse.Where(
                     Function(x)
                         Return x.UniqueKey = shiwakeUseRow.UniqueKey
                     End Function
@@ -291,17 +291,17 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
                     End Function
                 ).ToArray
 
-                If annaiShiwakeRows.Count = 0 Then Continue For
+                If denpyoShiwakeRows.Count = 0 Then Continue For
 
                 Dim writeResult As shiwakeWriteResultInfo = Nothing
 
-                writeResult = WriteShiwakeMeisai(annaiShiwakeRows,
+                writeResult = WriteShiwakeMeisai(denpyoShiwakeRows,
                                                  Nothing,
                                                  shiwakeUseRow.UniqueKey,
                                                  shiwakeToCreateData,
                                                  minDenpyoDate)
 
-                For Each shiwakeRow In annaiShiwakeRows
+                For Each shiwakeRow In denpyoShiwakeRows
 
                     If writeResult.IsError Then
                         shiwakeRow.Status = "取込エラー"
@@ -321,7 +321,7 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
                 counters.ErrorCount = counters.ErrorCount + writeResult.ErrorCount
                 counters.DeleteCount = counters.DeleteCount + writeResult.DeleteCount
 
-                frmProgress.Value += annaiShiwakeRows.Count
+                frmProgress.Value += denpyoShiwakeRows.Count
 
             Next
 
