@@ -51,44 +51,44 @@ Public Class frmZaiFw2SankiHikakuPlKoseiSettei
             ' Only row 0 of the parent's shared print-style data is read here and written in
             ' GetData. The cast requires the parent to be frmZaiFw2PrintStyleInput; any failure is
             ' shown by the Catch below.
-            Dim zzzde As ZaiOutputStyleData _
+            Dim outputStyleData As ZaiOutputStyleData _
                = CType(Me.ParentForm, frmZaiFw2PrintStyleInput).ResultData.ZaiOutputStyleData
 
             ' With no row, the controls keep their designer defaults: the checkbox is unchecked
             ' and each "0" option is selected.
-            If zzzde.M_ZaiOutputStyle.Count > 0 Then
-                Dim zode As ZaiOutputStyleData.M_ZaiOutputStyleRow _
-                    = zzzde.M_ZaiOutputStyle(0)
+            If outputStyleData.M_ZaiOutputStyle.Count > 0 Then
+                Dim outputStyleRow As ZaiOutputStyleData.M_ZaiOutputStyleRow _
+                    = outputStyleData.M_ZaiOutputStyle(0)
 
                 '三期比較ＰＬ構成図グラフ出力区分
-                If zode.KbSankiPLGraphOutputKbn = True Then
+                If outputStyleRow.KbSankiPLGraphOutputKbn = True Then
                     Me.chkKbSankiPLGraphOutputKbn.Checked = True
-                ElseIf zode.KbSankiPLGraphOutputKbn = False Then
+                ElseIf outputStyleRow.KbSankiPLGraphOutputKbn = False Then
                     Me.chkKbSankiPLGraphOutputKbn.Checked = False
                 End If
 
                 '三期比較ＰＬ構成図（前期以前金額）
-                If zode.NSankiPLKoseizuZenkiOutput.Equals(Kimatu) Then
+                If outputStyleRow.NSankiPLKoseizuZenkiOutput.Equals(Kimatu) Then
                     ' A stored value other than "0" or "1" leaves the current selection unchanged.
                     ' Equals compares the codes exactly.
                     Me.optSankiPLKoseizuZenkiOutput0.Checked = True
-                ElseIf zode.NSankiPLKoseizuZenkiOutput.Equals(Zennen) Then
+                ElseIf outputStyleRow.NSankiPLKoseizuZenkiOutput.Equals(Zennen) Then
                     Me.optSankiPLKoseizuZenkiOutput1.Checked = True
                 End If
 
                 '三期比較ＰＬ構成図（印刷時の金額単位区分）
-                If zode.NSankiPLKoseizuTanniKbn.Equals(Yen) Then
+                If outputStyleRow.NSankiPLKoseizuTanniKbn.Equals(Yen) Then
                     Me.optSankiPLKoseizuTanniKbn0.Checked = True
-                ElseIf zode.NSankiPLKoseizuTanniKbn.Equals(SenYen) Then
+                ElseIf outputStyleRow.NSankiPLKoseizuTanniKbn.Equals(SenYen) Then
                     Me.optSankiPLKoseizuTanniKbn1.Checked = True
                 End If
 
                 '三期比較ＰＬ構成図（決算仕訳区分）
-                If NBool(zode.NSankiPLKoseizuKessanShiwakeKbn) = False Then
+                If NBool(outputStyleRow.NSankiPLKoseizuKessanShiwakeKbn) = False Then
                     ' This flag is read through NBool and written back as a Boolean, unlike the
                     ' two string codes above.
                     Me.optSankiPLKoseizuKessanShiwakeKbn0.Checked = True
-                ElseIf NBool(zode.NSankiPLKoseizuKessanShiwakeKbn) = True Then
+                ElseIf NBool(outputStyleRow.NSankiPLKoseizuKessanShiwakeKbn) = True Then
                     Me.optSankiPLKoseizuKessanShiwakeKbn1.Checked = True
                 End If
 
@@ -128,10 +128,10 @@ Public Class frmZaiFw2SankiHikakuPlKoseiSettei
     Private Sub btnAffirmation_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAffirmation.Click
         Try
             If Me.IsLastPage = True Then
-                Dim flag As frmZaiFw2PrintStyleInput _
+                Dim frmParent As frmZaiFw2PrintStyleInput _
                   = CType(Me.ParentForm, frmZaiFw2PrintStyleInput)
                 '親フォームのデータ設定を行わせてからCloseする
-                flag.Close()
+                frmParent.Close()
             Else
                 MoveNext()
             End If
@@ -156,41 +156,41 @@ Public Class frmZaiFw2SankiHikakuPlKoseiSettei
     ''' 画面データを取得し変数に格納します。
     ''' </summary>
     Friend Sub GetData()
-        Dim doc As ZaiOutputStyleData = _
+        Dim outputStyleData As ZaiOutputStyleData = _
             CType(Me.ParentForm, frmZaiFw2PrintStyleInput).ResultData.ZaiOutputStyleData
 
         ' With no row, nothing is written and the choices on this page are not kept.
-        If doc.M_ZaiOutputStyle.Count > 0 Then
+        If outputStyleData.M_ZaiOutputStyle.Count > 0 Then
 
-            Dim doz As ZaiOutputStyleData.M_ZaiOutputStyleRow = doc.M_ZaiOutputStyle(0)
+            Dim outputStyleRow As ZaiOutputStyleData.M_ZaiOutputStyleRow = outputStyleData.M_ZaiOutputStyle(0)
 
             '三期比較ＰＬ構成図グラフ出力区分
             If Me.chkKbSankiPLGraphOutputKbn.Checked = True Then
-                doz.KbSankiPLGraphOutputKbn = True
+                outputStyleRow.KbSankiPLGraphOutputKbn = True
             ElseIf Me.chkKbSankiPLGraphOutputKbn.Checked = False Then
-                doz.KbSankiPLGraphOutputKbn = False
+                outputStyleRow.KbSankiPLGraphOutputKbn = False
             End If
 
             '三期比較ＰＬ構成図（前期以前金額）
             If Me.optSankiPLKoseizuZenkiOutput0.Checked = True Then
                 ' If neither option in a group is checked, the stored value is left as it was.
-                doz.NSankiPLKoseizuZenkiOutput = Kimatu
+                outputStyleRow.NSankiPLKoseizuZenkiOutput = Kimatu
             ElseIf Me.optSankiPLKoseizuZenkiOutput1.Checked = True Then
-                doz.NSankiPLKoseizuZenkiOutput = Zennen
+                outputStyleRow.NSankiPLKoseizuZenkiOutput = Zennen
             End If
 
             '三期比較ＰＬ構成図（印刷時の金額単位区分）
             If Me.optSankiPLKoseizuTanniKbn0.Checked = True Then
-                doz.NSankiPLKoseizuTanniKbn = Yen
+                outputStyleRow.NSankiPLKoseizuTanniKbn = Yen
             ElseIf Me.optSankiPLKoseizuTanniKbn1.Checked = True Then
-                doz.NSankiPLKoseizuTanniKbn = SenYen
+                outputStyleRow.NSankiPLKoseizuTanniKbn = SenYen
             End If
 
             '三期比較ＰＬ構成図（決算仕訳区分）
             If Me.optSankiPLKoseizuKessanShiwakeKbn0.Checked = True Then
-                doz.NSankiPLKoseizuKessanShiwakeKbn = False
+                outputStyleRow.NSankiPLKoseizuKessanShiwakeKbn = False
             ElseIf Me.optSankiPLKoseizuKessanShiwakeKbn1.Checked = True Then
-                doz.NSankiPLKoseizuKessanShiwakeKbn = True
+                outputStyleRow.NSankiPLKoseizuKessanShiwakeKbn = True
             End If
         End If
     End Sub
