@@ -132,17 +132,17 @@ Public Class frmZaiFw2ShohyoHozonchoYoshikiSettei
         ' Writes into the first output-style row; with no row, as on the display side, nothing
         ' is written.
         If outputStyleData.M_ZaiOutputStyle.Count = 0 Then Exit Sub
-        Dim zoso As Fw.Data.ZaiOutputStyleData.M_ZaiOutputStyleRow = outputStyleData.M_ZaiOutputStyle(0)
+        Dim rowOutputStyleData As Fw.Data.ZaiOutputStyleData.M_ZaiOutputStyleRow = outputStyleData.M_ZaiOutputStyle(0)
 
         '消費税額の下段出力設定
         If optZeigakuGedanOutput1.Checked = True Then
-            zoso.HozonchoZeigakuGedanOutputKbn = "1"
+            rowOutputStyleData.HozonchoZeigakuGedanOutputKbn = "1"
         ElseIf optZeigakuGedanOutput2.Checked = True Then
-            zoso.HozonchoZeigakuGedanOutputKbn = "2"
+            rowOutputStyleData.HozonchoZeigakuGedanOutputKbn = "2"
         Else
             ' Stores "0" whenever neither explicit option is checked, matching the read side where
             ' unknown codes fall back to option 0.
-            zoso.HozonchoZeigakuGedanOutputKbn = "0"
+            rowOutputStyleData.HozonchoZeigakuGedanOutputKbn = "0"
         End If
     End Sub
 
