@@ -27,7 +27,7 @@ Partial Public Class ZaiGtEigyoShushihyoOutputCreateLogic
         ' the 1-based month number.
         Dim i As Integer
         Dim j As Integer
-        Dim PsmDate As Date                                                               '事業期間の開始日
+        Dim StartDate As Date                                                               '事業期間の開始日
         '事業年度データ作成
         For i = 0 To eigyoShushihyonaibuInput.JigyoNendoData.Length - 1
             ' Only the first fiscal-year entry with a matching KiKbn is used. When none matches,
@@ -53,10 +53,10 @@ Partial Public Class ZaiGtEigyoShushihyoOutputCreateLogic
         Dim StartMonth As Integer                                                           '開始月
         If Not DrTsukisu Is Nothing AndAlso DrTsukisu.Length <> 0 Then
             Dim r As Zai.Fw.Data.CZaiTsukisuData.C_ZaiTsukisuRow = DrTsukisu(0)
-            ' When no valid row matches OutputMonthFrom, StartMonth stays 0 and PsmDate keeps its
+            ' When no valid row matches OutputMonthFrom, StartMonth stays 0 and StartDate keeps its
             ' default. Both values feed the sticky-note count.
             StartMonth = r.Tsukisu
-            PsmDate = r.KikanFrom
+            StartDate = r.KikanFrom
         End If
 
         DrTsukisu = Nothing
@@ -138,9 +138,9 @@ Partial Public Class ZaiGtEigyoShushihyoOutputCreateLogic
         If eigyoShushihyonaibuInput.OutputStyleDs.M_ZaiOutputStyle(0).FusenCheckKbn = True Then
             Dim colorKbn As Integer = eigyoShushihyonaibuInput.OutputStyleDs.M_ZaiOutputStyle(0).ColorKbn
             Dim kessanShiwakeKbn As Integer = eigyoShushihyonaibuInput.KessanShiwakeKbn
-            ' The count spans PsmDate to EndDate and StartMonth to EndMonth, filtered by the
+            ' The count spans StartDate to EndDate and StartMonth to EndMonth, filtered by the
             ' output-style color and closing-entry kind.
-            Dim FusenCount As Integer = New Zai.Fw2.DataAccess.ZaiFw2ShiwakeDenpyoDac().GetFusenDenpyoCount(usercontext.JimushoID, usercontext.Komonsaki.NaibuID, PsmDate, EndDate, colorKbn, kessanShiwakeKbn, StartMonth, EndMonth, Nothing, Nothing, 0)
+            Dim FusenCount As Integer = New Zai.Fw2.DataAccess.ZaiFw2ShiwakeDenpyoDac().GetFusenDenpyoCount(usercontext.JimushoID, usercontext.Komonsaki.NaibuID, StartDate, EndDate, colorKbn, kessanShiwakeKbn, StartMonth, EndMonth, Nothing, Nothing, 0)
             If FusenCount <> 0 Then
                 J_EigyoShushihyoHeaderRow.Fusen = "付箋あり"
                 FusenshiKbn = 1
