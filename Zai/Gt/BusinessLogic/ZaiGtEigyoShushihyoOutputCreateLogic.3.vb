@@ -1336,7 +1336,7 @@ Partial Public Class ZaiGtEigyoShushihyoOutputCreateLogic
 
         End If
 
-        Dim eigratsushihyoZandakaRow As CZaiEigyoShushihyoZandakaData.C_ZaiEigyoShushihyoZandakaRow
+        Dim eigyoShushihyoZandakaRow As CZaiEigyoShushihyoZandakaData.C_ZaiEigyoShushihyoZandakaRow
         Dim gyoRenBanTasu As Integer
 
         rows = Nothing
@@ -1346,21 +1346,21 @@ Partial Public Class ZaiGtEigyoShushihyoOutputCreateLogic
         ' DBNull, and blanked rows hold DBNull in these columns. Debit and credit columns are
         ' never flipped here.
         rows = DirectCast(eigyoShushihyo2NaibuInput.EigyoShushihyoZandakaDs.C_ZaiEigyoShushihyoZandaka, DataTable).Select("HyoKbn = 3 OR HyoKbn = 4", "HyoKbn,GyoRenban")
-        For Each eigratsushihyoZandakaRow In rows
+        For Each eigyoShushihyoZandakaRow In rows
 
-            If eigratsushihyoZandakaRow.HyoKbn = 3 Then
+            If eigyoShushihyoZandakaRow.HyoKbn = 3 Then
                 gyoRenBanTasu = 0
-            ElseIf eigratsushihyoZandakaRow.HyoKbn = 4 Then
+            ElseIf eigyoShushihyoZandakaRow.HyoKbn = 4 Then
                 ' This offset of 23 matches the placeholder numbering built above. For
                 ' example, HyoKbn 4 source row 5 is placeholder GyoRenban 28.
                 gyoRenBanTasu = 23
             End If
 
-            If eigratsushihyoZandakaRow.SeifuKbn.Equals("M") Then
+            If eigyoShushihyoZandakaRow.SeifuKbn.Equals("M") Then
 
                 For i As Integer = 0 To shisanfusaiShirabeMeisaiDs.C_ZaiShisanFusaiShirabeMeisai.Count - 1
 
-                    If eigratsushihyoZandakaRow.GyoRenban + gyoRenBanTasu = shisanfusaiShirabeMeisaiDs.C_ZaiShisanFusaiShirabeMeisai(i).GyoRenban Then
+                    If eigyoShushihyoZandakaRow.GyoRenban + gyoRenBanTasu = shisanfusaiShirabeMeisaiDs.C_ZaiShisanFusaiShirabeMeisai(i).GyoRenban Then
                         If shisanfusaiShirabeMeisaiDs.C_ZaiShisanFusaiShirabeMeisai(i).IsKishuZandakaNull = False Then
                             shisanfusaiShirabeMeisaiDs.C_ZaiShisanFusaiShirabeMeisai(i).KishuZandaka *= -1
                         End If
