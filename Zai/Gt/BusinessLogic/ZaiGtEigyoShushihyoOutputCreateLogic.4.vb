@@ -44,8 +44,8 @@ Partial Public Class ZaiGtEigyoShushihyoOutputCreateLogic
         Dim HasseiGakuSetteiArr As Array
 
         ' 繰越金
-        Dim kisukeiArrKr As Array = Array.CreateInstance(GetType(Decimal), 13)
-        Dim kisukeiArrKs As Array = Array.CreateInstance(GetType(Decimal), 13)
+        Dim KarikataHasseiGakuSetteiArr As Array = Array.CreateInstance(GetType(Decimal), 13)
+        Dim KashikataHasseiGakuSetteiArr As Array = Array.CreateInstance(GetType(Decimal), 13)
         HasseiGakuSetteiArr = Array.CreateInstance(GetType(Decimal), 13)
         Dim ZandakaGakuSetteiArr As Array = Array.CreateInstance(GetType(Decimal), 13)
 
@@ -186,9 +186,9 @@ Partial Public Class ZaiGtEigyoShushihyoOutputCreateLogic
 
                     For i4 As Integer = 1 To 13
                         KarikataHasseiGaku(i4 - 1) = KarikataHasseiGaku(i4 - 1) + NullReplace.NDec(drow(0)("KarikataHasseiGaku" + i4.ToString))
-                        kisukeiArrKr.SetValue(NullReplace.NDec(kisukeiArrKr.GetValue(i4 - 1)) + KarikataHasseiGaku(i4 - 1), i4 - 1)
+                        KarikataHasseiGakuSetteiArr.SetValue(NullReplace.NDec(KarikataHasseiGakuSetteiArr.GetValue(i4 - 1)) + KarikataHasseiGaku(i4 - 1), i4 - 1)
                         KashikataHasseiGaku(i4 - 1) = NullReplace.NDec(drow(0)("KashikataHasseiGaku" + i4.ToString))
-                        kisukeiArrKs.SetValue(NullReplace.NDec(kisukeiArrKs.GetValue(i4 - 1)) + KashikataHasseiGaku(i4 - 1), i4 - 1)
+                        KashikataHasseiGakuSetteiArr.SetValue(NullReplace.NDec(KashikataHasseiGakuSetteiArr.GetValue(i4 - 1)) + KashikataHasseiGaku(i4 - 1), i4 - 1)
                         HasseiGaku(i4 - 1) = NullReplace.NDec(drow(0)("HasseiGaku" + i4.ToString)) * sumFugo
                         HasseiGakuSetteiArr.SetValue(NullReplace.NDec(HasseiGakuSetteiArr.GetValue(i4 - 1)) + HasseiGaku(i4 - 1), i4 - 1)
                         ZandakaGaku(i4 - 1) = NullReplace.NDec(drow(0)("Zandaka" + i4.ToString)) * sumFugo
@@ -200,9 +200,9 @@ Partial Public Class ZaiGtEigyoShushihyoOutputCreateLogic
                     '事業収支表は決算の場合、決算なしの金額を使用する。
                     For i4 As Integer = 1 To 13
                         KarikataHasseiGaku(i4 - 1) = NullReplace.NDec(drow(0)("KarikataHasseiGaku" + i4.ToString + "KessanNashi"))
-                        kisukeiArrKr.SetValue(NullReplace.NDec(kisukeiArrKr.GetValue(i4 - 1)) + KarikataHasseiGaku(i4 - 1), i4 - 1)
+                        KarikataHasseiGakuSetteiArr.SetValue(NullReplace.NDec(KarikataHasseiGakuSetteiArr.GetValue(i4 - 1)) + KarikataHasseiGaku(i4 - 1), i4 - 1)
                         KashikataHasseiGaku(i4 - 1) = NullReplace.NDec(drow(0)("KashikataHasseiGaku" + i4.ToString + "KessanNashi"))
-                        kisukeiArrKs.SetValue(NullReplace.NDec(kisukeiArrKs.GetValue(i4 - 1)) + KashikataHasseiGaku(i4 - 1), i4 - 1)
+                        KashikataHasseiGakuSetteiArr.SetValue(NullReplace.NDec(KashikataHasseiGakuSetteiArr.GetValue(i4 - 1)) + KashikataHasseiGaku(i4 - 1), i4 - 1)
                         HasseiGaku(i4 - 1) = NullReplace.NDec(drow(0)("HasseiGaku" + i4.ToString + "KessanNashi")) * sumFugo
                         HasseiGakuSetteiArr.SetValue(NullReplace.NDec(HasseiGakuSetteiArr.GetValue(i4 - 1)) + HasseiGaku(i4 - 1), i4 - 1)
                         ZandakaGaku(i4 - 1) = NullReplace.NDec(drow(0)("Zandaka" + i4.ToString + "KessanNashi")) * sumFugo
@@ -314,8 +314,8 @@ Partial Public Class ZaiGtEigyoShushihyoOutputCreateLogic
             End If
             KamokuZandakaRow.KishuZandaka = KurikoshiZandakaRow
             For index As Integer = 1 To 13
-                KamokuZandakaRow.Item(CType("KarikataHasseiGaku" + index.ToString, String)) = NullReplace.NDec(kisukeiArrKr.GetValue(index - 1))
-                KamokuZandakaRow.Item(CType("KashikataHasseiGaku" + index.ToString, String)) = NullReplace.NDec(kisukeiArrKs.GetValue(index - 1))
+                KamokuZandakaRow.Item(CType("KarikataHasseiGaku" + index.ToString, String)) = NullReplace.NDec(KarikataHasseiGakuSetteiArr.GetValue(index - 1))
+                KamokuZandakaRow.Item(CType("KashikataHasseiGaku" + index.ToString, String)) = NullReplace.NDec(KashikataHasseiGakuSetteiArr.GetValue(index - 1))
                 KamokuZandakaRow.Item(CType("HasseiGaku" + index.ToString, String)) = NullReplace.NDec(HasseiGakuSetteiArr.GetValue(index - 1))
                 KamokuZandakaRow.Item(CType("Zandaka" + index.ToString, String)) = NullReplace.NDec(ZandakaGakuSetteiArr.GetValue(index - 1))
             Next
@@ -324,8 +324,8 @@ Partial Public Class ZaiGtEigyoShushihyoOutputCreateLogic
             shushihyoZandaka.C_ZaiEigyoShushihyoZandaka.AddC_ZaiEigyoShushihyoZandakaRow(KamokuZandakaRow)
 
             '変数クリア
-            Array.Clear(kisukeiArrKr, 0, kisukeiArrKr.Length)
-            Array.Clear(kisukeiArrKs, 0, kisukeiArrKs.Length)
+            Array.Clear(KarikataHasseiGakuSetteiArr, 0, KarikataHasseiGakuSetteiArr.Length)
+            Array.Clear(KashikataHasseiGakuSetteiArr, 0, KashikataHasseiGakuSetteiArr.Length)
             Array.Clear(HasseiGakuSetteiArr, 0, HasseiGakuSetteiArr.Length)
             Array.Clear(ZandakaGakuSetteiArr, 0, ZandakaGakuSetteiArr.Length)
             KurikoshiZandakaRow = 0
