@@ -468,34 +468,34 @@ Partial Public Class ZaiGtHakushiShisanhyoOutputCreateLogic
         shisanhyoHakushiHeaderRow = SetJigyoNendoGengoTo(shisanhyoHakushiHeaderRow, tsukiSuToDataRow.KikanTo)
 
         '出力対象の月数を決定
-        Dim zekkenTsukiSu As Integer
+        Dim taishoTsukiSu As Integer
 
         ' OutputRuiseki 0 prints the single month passed in. Any other value prints the
         ' cumulative figure up to TsukisuTo.
         If shisanhyoInputData.OutputRuiseki = 0 Then
             '個月分出力  
-            zekkenTsukiSu = tsukisu
+            taishoTsukiSu = tsukisu
         Else
             '累計
-            zekkenTsukiSu = shisanhyoInputData.TsukisuTo
+            taishoTsukiSu = shisanhyoInputData.TsukisuTo
         End If
 
 
 
         ' This overwrites the tsukiSuDataRow field set in CreateData with the single row for
-        ' zekkenTsukiSu. Row (0) is read without a count check, so zekkenTsukiSu must be a
+        ' taishoTsukiSu. Row (0) is read without a count check, so taishoTsukiSu must be a
         ' valid month for KiKbn.
         tsukiSuDataRow = tsukisuData.C_ZaiTsukisu.Select(String.Format(
                                                                      "KiKbn = {0} AND YukoKbn = 1 AND Tsukisu = {1}",
                                                                      shisanhyoInputData.KiKbn, _
-                                                                     zekkenTsukiSu))
+                                                                     taishoTsukiSu))
 
         shisanhyoHakushiHeaderRow = SetJigyoNendoGengoOut(shisanhyoHakushiHeaderRow,
                                                           tsukiSuDataRow(0).KikanTo)
 
 
         ' Month 13 marks the closing period, so Kessan is 1 only for it.
-        If zekkenTsukiSu = 13 Then
+        If taishoTsukiSu = 13 Then
 
             shisanhyoHakushiHeaderRow.Kessan = 1
 
@@ -522,7 +522,7 @@ Partial Public Class ZaiGtHakushiShisanhyoOutputCreateLogic
                 '@累計　の場合には　会計年度開始から指定月数終了時点までの期間に、綴り込まれている付箋を取得
                 fusenSyuryoHIzuke = tsukiSuDataRow(0).KikanTo
                 ' The start date comes from the row for the tsukisu argument and the end date
-                ' from the zekkenTsukiSu row. For example, tsukisu 1 with TsukisuTo 6 covers
+                ' from the taishoTsukiSu row. For example, tsukisu 1 with TsukisuTo 6 covers
                 ' the start of month 1 to the end of month 6.
                 fusenTukiSuDataRow = tsukisuData.C_ZaiTsukisu.Select(
                     String.Format("KiKbn = {0} AND YukoKbn = 1 AND Tsukisu = {1}", shisanhyoInputData.KiKbn,
