@@ -193,12 +193,12 @@ Partial Public Class ZaiGtHakushiShisanhyoOutputCreateLogic
                             karikataHasseiGaku = 0
 
                             '大ループ START
-                            For kounyuTsukisu As Integer = kaishiTsukisu To shuryoTsukisu
+                            For tsukisuLoop As Integer = kaishiTsukisu To shuryoTsukisu
                                 ' Each pass sends the fixed start month together with the loop
                                 ' month as the end month. The loop runs once per month from
                                 ' kaishiTsukisu through shuryoTsukisu. If TsukisuTo is before
                                 ' tsukisu, the body never runs and the sum stays 0.
-                                karikataHasseiGaku = karikataHasseiGaku + (GetKingakuFromKamoku(kaishiTsukisu, kounyuTsukisu, "KashikataHasseiGaku", kamokuZanDataRow(0)) - GetKingakuFromKamoku(kaishiTsukisu, kounyuTsukisu, "KarikataHasseiGaku", kamokuZanDataRow(0)))  '発生額（貸方）－発生額（借方）
+                                karikataHasseiGaku = karikataHasseiGaku + (GetKingakuFromKamoku(kaishiTsukisu, tsukisuLoop, "KashikataHasseiGaku", kamokuZanDataRow(0)) - GetKingakuFromKamoku(kaishiTsukisu, tsukisuLoop, "KarikataHasseiGaku", kamokuZanDataRow(0)))  '発生額（貸方）－発生額（借方）
                             Next
 
                             '借方発生額がマイナスの場合0を出力
@@ -212,8 +212,8 @@ Partial Public Class ZaiGtHakushiShisanhyoOutputCreateLogic
                             Dim kashikataHasseiGaku As Decimal
                             kashikataHasseiGaku = 0
                             '大ループ START
-                            For kounyuTsukisu As Integer = kaishiTsukisu To shuryoTsukisu
-                                kashikataHasseiGaku = kashikataHasseiGaku + (GetKingakuFromKamoku(kaishiTsukisu, kounyuTsukisu, "KarikataHasseiGaku", kamokuZanDataRow(0)) - GetKingakuFromKamoku(kaishiTsukisu, kounyuTsukisu, "KashikataHasseiGaku", kamokuZanDataRow(0)))  '発生額（借方）－発生額（貸方）
+                            For tsukisuLoop As Integer = kaishiTsukisu To shuryoTsukisu
+                                kashikataHasseiGaku = kashikataHasseiGaku + (GetKingakuFromKamoku(kaishiTsukisu, tsukisuLoop, "KarikataHasseiGaku", kamokuZanDataRow(0)) - GetKingakuFromKamoku(kaishiTsukisu, tsukisuLoop, "KashikataHasseiGaku", kamokuZanDataRow(0)))  '発生額（借方）－発生額（貸方）
                             Next
 
                             '貸方発生額がマイナスの場合0を出力
@@ -235,9 +235,9 @@ Partial Public Class ZaiGtHakushiShisanhyoOutputCreateLogic
                                 karikataHasseiGaku = 0
 
                                 '大ループ START
-                                For kounyuTsukisu As Integer = kaishiTsukisu To shuryoTsukisu
+                                For tsukisuLoop As Integer = kaishiTsukisu To shuryoTsukisu
 
-                                    karikataHasseiGaku = karikataHasseiGaku + GetKingakuFromKamoku(kaishiTsukisu, kounyuTsukisu, "KarikataHasseiGaku", kamokuZanDataRow(0))
+                                    karikataHasseiGaku = karikataHasseiGaku + GetKingakuFromKamoku(kaishiTsukisu, tsukisuLoop, "KarikataHasseiGaku", kamokuZanDataRow(0))
 
                                 Next
                                 ' Unlike the netted branches, no floor at zero is applied to
@@ -247,8 +247,8 @@ Partial Public Class ZaiGtHakushiShisanhyoOutputCreateLogic
                                 Dim kashikataHasseiGaku As Decimal
                                 kashikataHasseiGaku = 0
                                 '大ループ START
-                                For kounyuTsukisu As Integer = kaishiTsukisu To shuryoTsukisu
-                                    kashikataHasseiGaku = kashikataHasseiGaku + GetKingakuFromKamoku(kaishiTsukisu, kounyuTsukisu, "KashikataHasseiGaku", kamokuZanDataRow(0))
+                                For tsukisuLoop As Integer = kaishiTsukisu To shuryoTsukisu
+                                    kashikataHasseiGaku = kashikataHasseiGaku + GetKingakuFromKamoku(kaishiTsukisu, tsukisuLoop, "KashikataHasseiGaku", kamokuZanDataRow(0))
                                 Next
                                 shisanhyoHakushiMeisaiRow.KashikataHasseiGaku = kashikataHasseiGaku  '月分の金額（個別科目）を設定
 
@@ -266,8 +266,8 @@ Partial Public Class ZaiGtHakushiShisanhyoOutputCreateLogic
                                 karikataHasseiGaku = 0
 
                                 '大ループ START
-                                For kounyuTsukisu As Integer = kaishiTsukisu To shuryoTsukisu
-                                    karikataHasseiGaku = karikataHasseiGaku + (GetKingakuFromKamoku(kaishiTsukisu, kounyuTsukisu, "KarikataHasseiGaku", kamokuZanDataRow(0)) - GetKingakuFromKamoku(kaishiTsukisu, kounyuTsukisu, "KashikataHasseiGaku", kamokuZanDataRow(0)))  '発生額（借方）－発生額（貸方）
+                                For tsukisuLoop As Integer = kaishiTsukisu To shuryoTsukisu
+                                    karikataHasseiGaku = karikataHasseiGaku + (GetKingakuFromKamoku(kaishiTsukisu, tsukisuLoop, "KarikataHasseiGaku", kamokuZanDataRow(0)) - GetKingakuFromKamoku(kaishiTsukisu, tsukisuLoop, "KashikataHasseiGaku", kamokuZanDataRow(0)))  '発生額（借方）－発生額（貸方）
                                 Next
                                 shisanhyoHakushiMeisaiRow.KarikataHasseiGaku = karikataHasseiGaku  '月分の金額（個別科目）を設定
 
@@ -279,8 +279,8 @@ Partial Public Class ZaiGtHakushiShisanhyoOutputCreateLogic
                                 Dim kashikataHasseiGaku As Decimal
                                 kashikataHasseiGaku = 0
                                 '大ループ START
-                                For kounyuTsukisu As Integer = kaishiTsukisu To shuryoTsukisu
-                                    kashikataHasseiGaku = kashikataHasseiGaku + (GetKingakuFromKamoku(kaishiTsukisu, kounyuTsukisu, "KashikataHasseiGaku", kamokuZanDataRow(0)) - GetKingakuFromKamoku(kaishiTsukisu, kounyuTsukisu, "KarikataHasseiGaku", kamokuZanDataRow(0)))  '発生額（貸方）－発生額（借方）
+                                For tsukisuLoop As Integer = kaishiTsukisu To shuryoTsukisu
+                                    kashikataHasseiGaku = kashikataHasseiGaku + (GetKingakuFromKamoku(kaishiTsukisu, tsukisuLoop, "KashikataHasseiGaku", kamokuZanDataRow(0)) - GetKingakuFromKamoku(kaishiTsukisu, tsukisuLoop, "KarikataHasseiGaku", kamokuZanDataRow(0)))  '発生額（貸方）－発生額（借方）
                                 Next
                                 shisanhyoHakushiMeisaiRow.KashikataHasseiGaku = kashikataHasseiGaku  '月分の金額（個別科目）を設定
 
@@ -514,8 +514,8 @@ Partial Public Class ZaiGtHakushiShisanhyoOutputCreateLogic
                             karikataHasseiGaku = 0
 
                             '大ループ START
-                            For lsuLoop As Integer = kaishiTsukisu To shuryoTsukisu
-                                karikataHasseiGaku = karikataHasseiGaku + (GetKingakuFromGokei(kaishiTsukisu, lsuLoop, "KashikataHasseiGaku", gokeiKamokuZanDataRow(0)) - GetKingakuFromGokei(kaishiTsukisu, lsuLoop, "KarikataHasseiGaku", gokeiKamokuZanDataRow(0)))  '発生額（貸方）－発生額（借方）
+                            For tsukisuLoop As Integer = kaishiTsukisu To shuryoTsukisu
+                                karikataHasseiGaku = karikataHasseiGaku + (GetKingakuFromGokei(kaishiTsukisu, tsukisuLoop, "KashikataHasseiGaku", gokeiKamokuZanDataRow(0)) - GetKingakuFromGokei(kaishiTsukisu, tsukisuLoop, "KarikataHasseiGaku", gokeiKamokuZanDataRow(0)))  '発生額（貸方）－発生額（借方）
                             Next
                             '大ループ END
 
@@ -529,8 +529,8 @@ Partial Public Class ZaiGtHakushiShisanhyoOutputCreateLogic
                             kashikataHasseiGaku = 0
 
                             '大ループ START
-                            For lsuLoop As Integer = kaishiTsukisu To shuryoTsukisu
-                                kashikataHasseiGaku = kashikataHasseiGaku + (GetKingakuFromGokei(kaishiTsukisu, lsuLoop, "KarikataHasseiGaku", gokeiKamokuZanDataRow(0)) - GetKingakuFromGokei(kaishiTsukisu, lsuLoop, "KashikataHasseiGaku", gokeiKamokuZanDataRow(0)))  '発生額（借方）－発生額（貸方）
+                            For tsukisuLoop As Integer = kaishiTsukisu To shuryoTsukisu
+                                kashikataHasseiGaku = kashikataHasseiGaku + (GetKingakuFromGokei(kaishiTsukisu, tsukisuLoop, "KarikataHasseiGaku", gokeiKamokuZanDataRow(0)) - GetKingakuFromGokei(kaishiTsukisu, tsukisuLoop, "KashikataHasseiGaku", gokeiKamokuZanDataRow(0)))  '発生額（借方）－発生額（貸方）
                             Next
                             '大ループ END
 
@@ -549,8 +549,8 @@ Partial Public Class ZaiGtHakushiShisanhyoOutputCreateLogic
                                 karikataHasseiGaku = 0
 
                                 '大ループ START
-                                For lsuLoop As Integer = kaishiTsukisu To shuryoTsukisu
-                                    karikataHasseiGaku = karikataHasseiGaku + GetKingakuFromGokei(kaishiTsukisu, lsuLoop, "KarikataHasseiGaku", gokeiKamokuZanDataRow(0))
+                                For tsukisuLoop As Integer = kaishiTsukisu To shuryoTsukisu
+                                    karikataHasseiGaku = karikataHasseiGaku + GetKingakuFromGokei(kaishiTsukisu, tsukisuLoop, "KarikataHasseiGaku", gokeiKamokuZanDataRow(0))
                                 Next
                                 '大ループ END
 
@@ -559,8 +559,8 @@ Partial Public Class ZaiGtHakushiShisanhyoOutputCreateLogic
                                 Dim kashikataHasseiGaku As Decimal
                                 kashikataHasseiGaku = 0
                                 '大ループ START
-                                For lsuLoop As Integer = kaishiTsukisu To shuryoTsukisu
-                                    kashikataHasseiGaku = kashikataHasseiGaku + GetKingakuFromGokei(kaishiTsukisu, lsuLoop, "KashikataHasseiGaku", gokeiKamokuZanDataRow(0))
+                                For tsukisuLoop As Integer = kaishiTsukisu To shuryoTsukisu
+                                    kashikataHasseiGaku = kashikataHasseiGaku + GetKingakuFromGokei(kaishiTsukisu, tsukisuLoop, "KashikataHasseiGaku", gokeiKamokuZanDataRow(0))
                                 Next
                                 '大ループ END
 
@@ -574,8 +574,8 @@ Partial Public Class ZaiGtHakushiShisanhyoOutputCreateLogic
                                 karikataHasseiGaku = 0
 
                                 '大ループ START
-                                For lsuLoop As Integer = kaishiTsukisu To shuryoTsukisu
-                                    karikataHasseiGaku = karikataHasseiGaku + (GetKingakuFromGokei(kaishiTsukisu, lsuLoop, "KarikataHasseiGaku", gokeiKamokuZanDataRow(0)) - GetKingakuFromGokei(kaishiTsukisu, lsuLoop, "KashikataHasseiGaku", gokeiKamokuZanDataRow(0)))  '発生額（借方）－発生額（貸方）
+                                For tsukisuLoop As Integer = kaishiTsukisu To shuryoTsukisu
+                                    karikataHasseiGaku = karikataHasseiGaku + (GetKingakuFromGokei(kaishiTsukisu, tsukisuLoop, "KarikataHasseiGaku", gokeiKamokuZanDataRow(0)) - GetKingakuFromGokei(kaishiTsukisu, tsukisuLoop, "KashikataHasseiGaku", gokeiKamokuZanDataRow(0)))  '発生額（借方）－発生額（貸方）
                                 Next
                                 '大ループ END
 
@@ -590,8 +590,8 @@ Partial Public Class ZaiGtHakushiShisanhyoOutputCreateLogic
                                 kashikataHasseiGaku = 0
 
                                 '大ループ START
-                                For lsuLoop As Integer = kaishiTsukisu To shuryoTsukisu
-                                    kashikataHasseiGaku = kashikataHasseiGaku + (GetKingakuFromGokei(kaishiTsukisu, lsuLoop, "KashikataHasseiGaku", gokeiKamokuZanDataRow(0)) - GetKingakuFromGokei(kaishiTsukisu, lsuLoop, "KarikataHasseiGaku", gokeiKamokuZanDataRow(0)))  '発生額（貸方）－発生額（借方）
+                                For tsukisuLoop As Integer = kaishiTsukisu To shuryoTsukisu
+                                    kashikataHasseiGaku = kashikataHasseiGaku + (GetKingakuFromGokei(kaishiTsukisu, tsukisuLoop, "KashikataHasseiGaku", gokeiKamokuZanDataRow(0)) - GetKingakuFromGokei(kaishiTsukisu, tsukisuLoop, "KarikataHasseiGaku", gokeiKamokuZanDataRow(0)))  '発生額（貸方）－発生額（借方）
                                 Next
                                 '大ループ END
 
