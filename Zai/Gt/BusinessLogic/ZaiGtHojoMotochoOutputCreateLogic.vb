@@ -62,77 +62,77 @@ Public Class ZaiGtHojoMotochoOutputCreateLogic
 		' Builds the detail list, the totals list or both, depending on hojoMotochoOutputKbn.
 		' It then sets the mismatch flag and copies the client's department, project and
 		' electronic-book settings onto the result.
-		Dim certainOutput As New ZaiGtHojoMotochoOutputResultData
+		Dim resultData As New ZaiGtHojoMotochoOutputResultData
 
 		'出力方式
 		Dim outputStyleDs As New ZaiOutputStyleDac
 		' The first output-style row is read below without a count check, so at least one row
 		' must exist for this client.
-		certainOutput.OutputStyleDs = outputStyleDs.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID)
+		resultData.OutputStyleDs = outputStyleDs.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID)
 
 		'財務_基本情報
 		Dim zaiDs As ZaiBasicInfoData = Me.GetZaiData(userContext)
 
 		'上期・下期を作成する場合
-		Dim motoPaperKbn As String = certainOutput.OutputStyleDs.M_ZaiOutputStyle(0).MotoPaperKbn
+		Dim motoPaperKbn As String = resultData.OutputStyleDs.M_ZaiOutputStyle(0).MotoPaperKbn
 
 		' 0 builds both lists, passing the fixed kinds 1 and 2 to the builders. Any value
 		' other than 0, 1 or 2 builds neither list: both result sets stay unassigned and
 		' OutputDataFlg is left as constructed.
 		If hojoMotochoOutputKbn = 0 Then 'とりあえずIF仕様が定義されていないので外部ＩＦの内容を反映
 			'明細一覧表データ
-			certainOutput.HojoMotochoMeisaiResultDs = Me.GetHojoMotochoMeisaiResultData(userContext, HojoMotochoOutputKbnForMeisai, motochoData)
+			resultData.HojoMotochoMeisaiResultDs = Me.GetHojoMotochoMeisaiResultData(userContext, HojoMotochoOutputKbnForMeisai, motochoData)
 
 			'合計一覧データ（上期・下期）
-			certainOutput.HojoMotochoGokeiResultDs = Me.GetHojoMotochoGokeiResultData(userContext, HojoMotochoOutputKbnForGoukei, motoPaperKbn, motochoData)
+			resultData.HojoMotochoGokeiResultDs = Me.GetHojoMotochoGokeiResultData(userContext, HojoMotochoOutputKbnForGoukei, motoPaperKbn, motochoData)
 
 			' These counts never meet Nothing, because the builders' empty-result paths still
 			' assign an empty detail table.
-			If certainOutput.HojoMotochoMeisaiResultDs.HojoMotochoMeisaiDs.C_ZaiMotochoMeisai.Count = 0 AndAlso _
-			  certainOutput.HojoMotochoGokeiResultDs.HojoMotochoMeisaiDs.C_ZaiHojoMotochoGokeiMeisai.Count = 0 Then
+			If resultData.HojoMotochoMeisaiResultDs.HojoMotochoMeisaiDs.C_ZaiMotochoMeisai.Count = 0 AndAlso _
+			  resultData.HojoMotochoGokeiResultDs.HojoMotochoMeisaiDs.C_ZaiHojoMotochoGokeiMeisai.Count = 0 Then
 				'明細一覧表、合計一覧表にデータがない場合
 
-				certainOutput.OutputDataFlg = False
+				resultData.OutputDataFlg = False
 			Else
 				'データがある場合
-				certainOutput.OutputDataFlg = True
+				resultData.OutputDataFlg = True
 
 				'明細一覧表にデータがない場合
-				If certainOutput.HojoMotochoMeisaiResultDs.HojoMotochoMeisaiDs.C_ZaiMotochoMeisai.Count = 0 Then
+				If resultData.HojoMotochoMeisaiResultDs.HojoMotochoMeisaiDs.C_ZaiMotochoMeisai.Count = 0 Then
 					' Only the empty list is marked. The overall flag stays True, so the other
 					' list is still output.
-					certainOutput.HojoMotochoMeisaiResultDs.OutputDataFlg = False
+					resultData.HojoMotochoMeisaiResultDs.OutputDataFlg = False
 				End If
 
 				'合計一覧表にデータがない場合
-				If certainOutput.HojoMotochoGokeiResultDs.HojoMotochoMeisaiDs.C_ZaiHojoMotochoGokeiMeisai.Count = 0 Then
-					certainOutput.HojoMotochoGokeiResultDs.OutputDataFlg = False
+				If resultData.HojoMotochoGokeiResultDs.HojoMotochoMeisaiDs.C_ZaiHojoMotochoGokeiMeisai.Count = 0 Then
+					resultData.HojoMotochoGokeiResultDs.OutputDataFlg = False
 				End If
 
 			End If
 
 		ElseIf hojoMotochoOutputKbn = HojoMotochoOutputKbnForMeisai Then
 			'明細一覧表を作成する場合
-			certainOutput.HojoMotochoMeisaiResultDs = Me.GetHojoMotochoMeisaiResultData(userContext, hojoMotochoOutputKbn, motochoData)
+			resultData.HojoMotochoMeisaiResultDs = Me.GetHojoMotochoMeisaiResultData(userContext, hojoMotochoOutputKbn, motochoData)
 
-			If certainOutput.HojoMotochoMeisaiResultDs.HojoMotochoMeisaiDs.C_ZaiMotochoMeisai.Count = 0 Then
+			If resultData.HojoMotochoMeisaiResultDs.HojoMotochoMeisaiDs.C_ZaiMotochoMeisai.Count = 0 Then
 				'データがない場合
-				certainOutput.OutputDataFlg = False
+				resultData.OutputDataFlg = False
 			Else
 				'データがある場合
-				certainOutput.OutputDataFlg = True
+				resultData.OutputDataFlg = True
 			End If
 
 		ElseIf hojoMotochoOutputKbn = HojoMotochoOutputKbnForGoukei Then
 			'合計一覧表を作成する場合
-			certainOutput.HojoMotochoGokeiResultDs = Me.GetHojoMotochoGokeiResultData(userContext, hojoMotochoOutputKbn, motoPaperKbn, motochoData)
+			resultData.HojoMotochoGokeiResultDs = Me.GetHojoMotochoGokeiResultData(userContext, hojoMotochoOutputKbn, motoPaperKbn, motochoData)
 
-			If certainOutput.HojoMotochoGokeiResultDs.HojoMotochoMeisaiDs.C_ZaiHojoMotochoGokeiMeisai.Count = 0 Then
+			If resultData.HojoMotochoGokeiResultDs.HojoMotochoMeisaiDs.C_ZaiHojoMotochoGokeiMeisai.Count = 0 Then
 				'データがない場合
-				certainOutput.OutputDataFlg = False
+				resultData.OutputDataFlg = False
 			Else
 				'データがある場合
-				certainOutput.OutputDataFlg = True
+				resultData.OutputDataFlg = True
 			End If
 
 		End If
@@ -141,21 +141,21 @@ Public Class ZaiGtHojoMotochoOutputCreateLogic
 		' UnCheckFlg. UnCheckFlg is only ever set to True in this class, so a mismatch found
 		' by an earlier call on the same instance still reports True here.
 		If UnCheckFlg Then
-			certainOutput.AnMatchUmuFlg = True
+			resultData.AnMatchUmuFlg = True
 		Else
-			certainOutput.AnMatchUmuFlg = False
+			resultData.AnMatchUmuFlg = False
 		End If
 
 		'2014/06/11 免税事業者等のお知らせによる「←」文字追加対応 Start -----------
 
 		'財務共通情報を編集
-		certainOutput.BumonKanriShiyoKbn = zaiDs.M_ZaiBasicInfo(0).BumonKanriShiyoKbn
-		certainOutput.ProjectKanriShiyoKbn = zaiDs.M_ZaiBasicInfo(0).ProjectKanriShiyoKbn
-		certainOutput.DenshiChoboShiyoKbn = zaiDs.M_ZaiBasicInfo(0).DenshiChoboShiyoKbn
+		resultData.BumonKanriShiyoKbn = zaiDs.M_ZaiBasicInfo(0).BumonKanriShiyoKbn
+		resultData.ProjectKanriShiyoKbn = zaiDs.M_ZaiBasicInfo(0).ProjectKanriShiyoKbn
+		resultData.DenshiChoboShiyoKbn = zaiDs.M_ZaiBasicInfo(0).DenshiChoboShiyoKbn
 
 		'2014/06/11 免税事業者等のお知らせによる「←」文字追加対応 End -------------
 
-		Return certainOutput
+		Return resultData
 
 	End Function
 
@@ -217,7 +217,7 @@ Public Class ZaiGtHojoMotochoOutputCreateLogic
 		'月数情報を集計
 		Dim shokiTsuki As New Dictionary(Of Integer, Integer)
 
-		Dim ditsukisuRow As CZaiTsukisuData.C_ZaiTsukisuRow
+		Dim tsukisuRow As CZaiTsukisuData.C_ZaiTsukisuRow
 
 		'月数情報選択クエリ条件
 		Dim tsukisuLoc() As DataRow = tsukisu.C_ZaiTsukisu.Select(String.Format("KiKbn={0} AND Tsuki<>0", zaiGtMotochoData.KiKbn), "Tsukisu ASC")
@@ -226,10 +226,10 @@ Public Class ZaiGtHojoMotochoOutputCreateLogic
 		' throws on a repeated key, so the filtered rows must have distinct Tsukisu values. A
 		' header whose Tsukisuu is not in the map gets month 0.
 		For tsukisuNum As Integer = 0 To tsukisuLoc.Length - 1
-			ditsukisuRow = tsukisuLoc(tsukisuNum)
+			tsukisuRow = tsukisuLoc(tsukisuNum)
 
 			'追加
-			shokiTsuki.Add(ditsukisuRow.Tsukisu, ditsukisuRow.Tsuki)
+			shokiTsuki.Add(tsukisuRow.Tsukisu, tsukisuRow.Tsuki)
 		Next tsukisuNum
 
 		'年が切り替わった時に一度作成する
