@@ -952,14 +952,14 @@ Public Class ZaiGtHokokushikiShisanhyoA4OutputCreateLogic
         Dim du As New DateUtil
 
         '和暦期間
-        Dim jikikanTo As JapaneseEra
+        Dim jikikanFrom As JapaneseEra
 
         '和暦に編集する(from)
-        jikikanTo = du.ToJapaneseEra(kikanFrom)
-        shisanhyoHakushiA4HeaderRow.FromJigyoNendoGengo = jikikanTo.Era
-        shisanhyoHakushiA4HeaderRow.FromJigyoNendoNen = jikikanTo.Year
-        shisanhyoHakushiA4HeaderRow.FromJigyoNendoTsuki = jikikanTo.Month
-        shisanhyoHakushiA4HeaderRow.FromJigyoNendoHi = jikikanTo.Day
+        jikikanFrom = du.ToJapaneseEra(kikanFrom)
+        shisanhyoHakushiA4HeaderRow.FromJigyoNendoGengo = jikikanFrom.Era
+        shisanhyoHakushiA4HeaderRow.FromJigyoNendoNen = jikikanFrom.Year
+        shisanhyoHakushiA4HeaderRow.FromJigyoNendoTsuki = jikikanFrom.Month
+        shisanhyoHakushiA4HeaderRow.FromJigyoNendoHi = jikikanFrom.Day
 
         Return shisanhyoHakushiA4HeaderRow
     End Function
@@ -1709,16 +1709,16 @@ Public Class ZaiGtHokokushikiShisanhyoA4OutputCreateLogic
         ' applies the layout flags, the two sign flags, the movement display rule and the ratio.
         Dim reportKamokuName As String
         Dim sokei As Decimal
-        Dim sableftMonthIndex As Integer, sabrightMonthIndex As Integer '集計開始月数、集計終了月数
+        Dim kaishiTsukisu As Integer, shuryoTsukisu As Integer '集計開始月数、集計終了月数
         ' Non-cumulative pages span one month. Cumulative pages span tsukisu to TsukisuTo: From 4
         ' to To 6 gives the opening balance at month 3, debits and credits summed over 4 to 6, and
         ' the closing balance at month 6.
         If shisanhyoInputData.OutputRuiseki = 0 Then
-            sableftMonthIndex = tsukisu
-            sabrightMonthIndex = tsukisu
+            kaishiTsukisu = tsukisu
+            shuryoTsukisu = tsukisu
         ElseIf shisanhyoInputData.OutputRuiseki = 1 Then
-            sableftMonthIndex = tsukisu
-            sabrightMonthIndex = shisanhyoInputData.TsukisuTo
+            kaishiTsukisu = tsukisu
+            shuryoTsukisu = shisanhyoInputData.TsukisuTo
         End If
 
 
@@ -1776,10 +1776,10 @@ Public Class ZaiGtHokokushikiShisanhyoA4OutputCreateLogic
                     ' The first month uses KishuZandaka because no earlier month column exists.
                     ' Otherwise the previous month's balance is read; (left-1, left-1) works in
                     ' either mode.
-                    If sableftMonthIndex = 1 Then
+                    If kaishiTsukisu = 1 Then
                         shisanhyoHakushiA4MeisaiRow.ZengetsuZandaka = kamokuZandakaDataRow(0).KishuZandaka
                     Else
-                        shisanhyoHakushiA4MeisaiRow.ZengetsuZandaka = GetKingakuFromKamoku(sableftMonthIndex - 1, sableftMonthIndex - 1, "Zandaka", kamokuZandakaDataRow(0))
+                        shisanhyoHakushiA4MeisaiRow.ZengetsuZandaka = GetKingakuFromKamoku(kaishiTsukisu - 1, kaishiTsukisu - 1, "Zandaka", kamokuZandakaDataRow(0))
                     End If
                     ' KamokuTotalSeifuKbn is skipped for "****" rows because SetKamokuZandakaData
                     ' already applied it per account when merging. If SeifuKbn is also "M", the
@@ -1794,11 +1794,11 @@ Public Class ZaiGtHokokushikiShisanhyoA4OutputCreateLogic
                     '発生額表現区分が「2」の場合
                     If chohyoOrderExRowC.HasseiHyogenKbn.Equals("2") Then
                         sokei = 0
-                        For k0 As Integer = sableftMonthIndex To sabrightMonthIndex
+                        For k0 As Integer = kaishiTsukisu To shuryoTsukisu
                             ' HasseiHyogenKbn "2" nets the movements with the sides swapped. Debit
                             ' 500 and credit 200 show as debit 0 and credit 300.
-                            sokei += GetKingakuFromKamoku(sableftMonthIndex, k0, "KashikataHasseiGaku", kamokuZandakaDataRow(0)) _
-                            - GetKingakuFromKamoku(sableftMonthIndex, k0, "KarikataHasseiGaku", kamokuZandakaDataRow(0))    '借方発生額
+                            sokei += GetKingakuFromKamoku(kaishiTsukisu, k0, "KashikataHasseiGaku", kamokuZandakaDataRow(0)) _
+                            - GetKingakuFromKamoku(kaishiTsukisu, k0, "KarikataHasseiGaku", kamokuZandakaDataRow(0))    '借方発生額
                         Next
                         shisanhyoHakushiA4MeisaiRow.KarikataHasseiGaku = sokei
                         If shisanhyoHakushiA4MeisaiRow.KarikataHasseiGaku < 0 Then
@@ -1806,9 +1806,9 @@ Public Class ZaiGtHokokushikiShisanhyoA4OutputCreateLogic
                         End If
 
                         sokei = 0
-                        For k1 As Integer = sableftMonthIndex To sabrightMonthIndex
-                            sokei += GetKingakuFromKamoku(sableftMonthIndex, k1, "KarikataHasseiGaku", kamokuZandakaDataRow(0)) _
-                            - GetKingakuFromKamoku(sableftMonthIndex, k1, "KashikataHasseiGaku", kamokuZandakaDataRow(0))    '貸方発生額
+                        For k1 As Integer = kaishiTsukisu To shuryoTsukisu
+                            sokei += GetKingakuFromKamoku(kaishiTsukisu, k1, "KarikataHasseiGaku", kamokuZandakaDataRow(0)) _
+                            - GetKingakuFromKamoku(kaishiTsukisu, k1, "KashikataHasseiGaku", kamokuZandakaDataRow(0))    '貸方発生額
                         Next
                         shisanhyoHakushiA4MeisaiRow.KashikataHasseiGaku = sokei
                         If shisanhyoHakushiA4MeisaiRow.KashikataHasseiGaku < 0 Then
@@ -1822,14 +1822,14 @@ Public Class ZaiGtHokokushikiShisanhyoA4OutputCreateLogic
                         ' Gross display: each column is the sum of its own monthly amounts. Any
                         ' HasseiHyogenKbn not covered by these branches leaves both columns at 0.
                         sokei = 0
-                        For k2 As Integer = sableftMonthIndex To sabrightMonthIndex
-                            sokei += GetKingakuFromKamoku(sableftMonthIndex, k2, "KarikataHasseiGaku", kamokuZandakaDataRow(0))
+                        For k2 As Integer = kaishiTsukisu To shuryoTsukisu
+                            sokei += GetKingakuFromKamoku(kaishiTsukisu, k2, "KarikataHasseiGaku", kamokuZandakaDataRow(0))
                         Next
                         shisanhyoHakushiA4MeisaiRow.KarikataHasseiGaku = sokei
 
                         sokei = 0
-                        For k3 As Integer = sableftMonthIndex To sabrightMonthIndex
-                            sokei += GetKingakuFromKamoku(sableftMonthIndex, k3, "KashikataHasseiGaku", kamokuZandakaDataRow(0))
+                        For k3 As Integer = kaishiTsukisu To shuryoTsukisu
+                            sokei += GetKingakuFromKamoku(kaishiTsukisu, k3, "KashikataHasseiGaku", kamokuZandakaDataRow(0))
                         Next
                         shisanhyoHakushiA4MeisaiRow.KashikataHasseiGaku = sokei
 
@@ -1840,9 +1840,9 @@ Public Class ZaiGtHokokushikiShisanhyoA4OutputCreateLogic
                         ' Netting puts the difference on one side and floors the other at 0. Debit
                         ' 500 and credit 200 show as debit 300 and credit 0.
                         sokei = 0
-                        For k4 As Integer = sableftMonthIndex To sabrightMonthIndex
-                            sokei += GetKingakuFromKamoku(sableftMonthIndex, k4, "KarikataHasseiGaku", kamokuZandakaDataRow(0)) _
-                            - GetKingakuFromKamoku(sableftMonthIndex, k4, "KashikataHasseiGaku", kamokuZandakaDataRow(0))
+                        For k4 As Integer = kaishiTsukisu To shuryoTsukisu
+                            sokei += GetKingakuFromKamoku(kaishiTsukisu, k4, "KarikataHasseiGaku", kamokuZandakaDataRow(0)) _
+                            - GetKingakuFromKamoku(kaishiTsukisu, k4, "KashikataHasseiGaku", kamokuZandakaDataRow(0))
 
                         Next
                         shisanhyoHakushiA4MeisaiRow.KarikataHasseiGaku = sokei
@@ -1851,9 +1851,9 @@ Public Class ZaiGtHokokushikiShisanhyoA4OutputCreateLogic
                         End If
 
                         sokei = 0
-                        For k5 As Integer = sableftMonthIndex To sabrightMonthIndex
-                            sokei += GetKingakuFromKamoku(sableftMonthIndex, k5, "KashikataHasseiGaku", kamokuZandakaDataRow(0)) _
-                            - GetKingakuFromKamoku(sableftMonthIndex, k5, "KarikataHasseiGaku", kamokuZandakaDataRow(0))
+                        For k5 As Integer = kaishiTsukisu To shuryoTsukisu
+                            sokei += GetKingakuFromKamoku(kaishiTsukisu, k5, "KashikataHasseiGaku", kamokuZandakaDataRow(0)) _
+                            - GetKingakuFromKamoku(kaishiTsukisu, k5, "KarikataHasseiGaku", kamokuZandakaDataRow(0))
 
                         Next
                         shisanhyoHakushiA4MeisaiRow.KashikataHasseiGaku = sokei
@@ -1862,7 +1862,7 @@ Public Class ZaiGtHokokushikiShisanhyoA4OutputCreateLogic
                         End If
                     End If
                     ' In cumulative mode this reads TsukisuTo's balance.
-                    shisanhyoHakushiA4MeisaiRow.TogetsuZandaka = GetKingakuFromKamoku(sableftMonthIndex, sabrightMonthIndex, "Zandaka", kamokuZandakaDataRow(0))
+                    shisanhyoHakushiA4MeisaiRow.TogetsuZandaka = GetKingakuFromKamoku(kaishiTsukisu, shuryoTsukisu, "Zandaka", kamokuZandakaDataRow(0))
 
                     If Not shisanhyoHakushiA4MeisaiRow.KamokuCode = "****" AndAlso chohyoOrderExRowC.KamokuTotalSeifuKbn.Equals("M") Then
                         shisanhyoHakushiA4MeisaiRow.TogetsuZandaka = shisanhyoHakushiA4MeisaiRow.TogetsuZandaka * -1
@@ -1893,7 +1893,7 @@ Public Class ZaiGtHokokushikiShisanhyoA4OutputCreateLogic
                     End If
                 ElseIf shisanhyoInputData.ChohyoKbn = 1 Then
                     '残高
-                    shisanhyoHakushiA4MeisaiRow.ZengetsuZandaka = GetKingakuFromKamoku(sableftMonthIndex, sabrightMonthIndex, "Zandaka", kamokuZandakaDataRow(0))
+                    shisanhyoHakushiA4MeisaiRow.ZengetsuZandaka = GetKingakuFromKamoku(kaishiTsukisu, shuryoTsukisu, "Zandaka", kamokuZandakaDataRow(0))
 
                     If Not shisanhyoHakushiA4MeisaiRow.KamokuCode = "****" AndAlso chohyoOrderExRowC.KamokuTotalSeifuKbn.Equals("M") Then
                         shisanhyoHakushiA4MeisaiRow.ZengetsuZandaka = shisanhyoHakushiA4MeisaiRow.ZengetsuZandaka * -1
@@ -1985,10 +1985,10 @@ Public Class ZaiGtHokokushikiShisanhyoA4OutputCreateLogic
             If Not gokeiKamokuZandakaDataRow Is Nothing AndAlso 0 < gokeiKamokuZandakaDataRow.Length Then
                 ' Same rules as account rows, read from the total balance row.
                 If shisanhyoInputData.ChohyoKbn = 0 Then
-                    If sableftMonthIndex = 1 Then
+                    If kaishiTsukisu = 1 Then
                         shisanhyoHakushiA4MeisaiRow.ZengetsuZandaka = gokeiKamokuZandakaDataRow(0).KishuZandaka
                     Else
-                        shisanhyoHakushiA4MeisaiRow.ZengetsuZandaka = GetKingakuFromGokei(sableftMonthIndex - 1, sableftMonthIndex - 1, "Zandaka", gokeiKamokuZandakaDataRow(0))
+                        shisanhyoHakushiA4MeisaiRow.ZengetsuZandaka = GetKingakuFromGokei(kaishiTsukisu - 1, kaishiTsukisu - 1, "Zandaka", gokeiKamokuZandakaDataRow(0))
                     End If
 
                     ' Total rows never carry "****", so KamokuTotalSeifuKbn always applies here.
@@ -2003,9 +2003,9 @@ Public Class ZaiGtHokokushikiShisanhyoA4OutputCreateLogic
                     If chohyoOrderExRowC.HasseiHyogenKbn.Equals("2") Then
 
                         sokei = 0
-                        For k0 As Integer = sableftMonthIndex To sabrightMonthIndex
-                            sokei += GetKingakuFromGokei(sableftMonthIndex, k0, "KashikataHasseiGaku", gokeiKamokuZandakaDataRow(0)) _
-                                   - GetKingakuFromGokei(sableftMonthIndex, k0, "KarikataHasseiGaku", gokeiKamokuZandakaDataRow(0))    '借方発生額
+                        For k0 As Integer = kaishiTsukisu To shuryoTsukisu
+                            sokei += GetKingakuFromGokei(kaishiTsukisu, k0, "KashikataHasseiGaku", gokeiKamokuZandakaDataRow(0)) _
+                                   - GetKingakuFromGokei(kaishiTsukisu, k0, "KarikataHasseiGaku", gokeiKamokuZandakaDataRow(0))    '借方発生額
                         Next
                         shisanhyoHakushiA4MeisaiRow.KarikataHasseiGaku = sokei
                         If shisanhyoHakushiA4MeisaiRow.KarikataHasseiGaku < 0 Then
@@ -2013,9 +2013,9 @@ Public Class ZaiGtHokokushikiShisanhyoA4OutputCreateLogic
                         End If
 
                         sokei = 0
-                        For k1 As Integer = sableftMonthIndex To sabrightMonthIndex
-                            sokei += GetKingakuFromGokei(sableftMonthIndex, k1, "KarikataHasseiGaku", gokeiKamokuZandakaDataRow(0)) _
-                                   - GetKingakuFromGokei(sableftMonthIndex, k1, "KashikataHasseiGaku", gokeiKamokuZandakaDataRow(0))    '貸方発生額
+                        For k1 As Integer = kaishiTsukisu To shuryoTsukisu
+                            sokei += GetKingakuFromGokei(kaishiTsukisu, k1, "KarikataHasseiGaku", gokeiKamokuZandakaDataRow(0)) _
+                                   - GetKingakuFromGokei(kaishiTsukisu, k1, "KashikataHasseiGaku", gokeiKamokuZandakaDataRow(0))    '貸方発生額
                         Next
                         shisanhyoHakushiA4MeisaiRow.KashikataHasseiGaku = sokei
                         If shisanhyoHakushiA4MeisaiRow.KashikataHasseiGaku < 0 Then
@@ -2026,14 +2026,14 @@ Public Class ZaiGtHokokushikiShisanhyoA4OutputCreateLogic
                     ElseIf (chohyoOrderExRowC.HasseiHyogenKbn.Equals("0") AndAlso Me.outputStyleRow.ShisanhyoSonekiKariKashiKbn.Equals("1")) _
                       OrElse (chohyoOrderExRowC.HasseiHyogenKbn.Equals("1")) Then
                         sokei = 0
-                        For k2 As Integer = sableftMonthIndex To sabrightMonthIndex
-                            sokei += GetKingakuFromGokei(sableftMonthIndex, k2, "KarikataHasseiGaku", gokeiKamokuZandakaDataRow(0))
+                        For k2 As Integer = kaishiTsukisu To shuryoTsukisu
+                            sokei += GetKingakuFromGokei(kaishiTsukisu, k2, "KarikataHasseiGaku", gokeiKamokuZandakaDataRow(0))
                         Next
                         shisanhyoHakushiA4MeisaiRow.KarikataHasseiGaku = sokei
 
                         sokei = 0
-                        For k3 As Integer = sableftMonthIndex To sabrightMonthIndex
-                            sokei += GetKingakuFromGokei(sableftMonthIndex, k3, "KashikataHasseiGaku", gokeiKamokuZandakaDataRow(0))
+                        For k3 As Integer = kaishiTsukisu To shuryoTsukisu
+                            sokei += GetKingakuFromGokei(kaishiTsukisu, k3, "KashikataHasseiGaku", gokeiKamokuZandakaDataRow(0))
                         Next
                         shisanhyoHakushiA4MeisaiRow.KashikataHasseiGaku = sokei
 
@@ -2042,9 +2042,9 @@ Public Class ZaiGtHokokushikiShisanhyoA4OutputCreateLogic
                         OrElse (chohyoOrderExRowC.HasseiHyogenKbn.Equals("3")) Then
 
                         sokei = 0
-                        For k4 As Integer = sableftMonthIndex To sabrightMonthIndex
-                            sokei += GetKingakuFromGokei(sableftMonthIndex, k4, "KarikataHasseiGaku", gokeiKamokuZandakaDataRow(0)) _
-                                   - GetKingakuFromGokei(sableftMonthIndex, k4, "KashikataHasseiGaku", gokeiKamokuZandakaDataRow(0))
+                        For k4 As Integer = kaishiTsukisu To shuryoTsukisu
+                            sokei += GetKingakuFromGokei(kaishiTsukisu, k4, "KarikataHasseiGaku", gokeiKamokuZandakaDataRow(0)) _
+                                   - GetKingakuFromGokei(kaishiTsukisu, k4, "KashikataHasseiGaku", gokeiKamokuZandakaDataRow(0))
                         Next
                         shisanhyoHakushiA4MeisaiRow.KarikataHasseiGaku = sokei
                         If shisanhyoHakushiA4MeisaiRow.KarikataHasseiGaku < 0 Then
@@ -2052,9 +2052,9 @@ Public Class ZaiGtHokokushikiShisanhyoA4OutputCreateLogic
                         End If
 
                         sokei = 0
-                        For k5 As Integer = sableftMonthIndex To sabrightMonthIndex
-                            sokei += GetKingakuFromGokei(sableftMonthIndex, k5, "KashikataHasseiGaku", gokeiKamokuZandakaDataRow(0)) _
-                                   - GetKingakuFromGokei(sableftMonthIndex, k5, "KarikataHasseiGaku", gokeiKamokuZandakaDataRow(0))
+                        For k5 As Integer = kaishiTsukisu To shuryoTsukisu
+                            sokei += GetKingakuFromGokei(kaishiTsukisu, k5, "KashikataHasseiGaku", gokeiKamokuZandakaDataRow(0)) _
+                                   - GetKingakuFromGokei(kaishiTsukisu, k5, "KarikataHasseiGaku", gokeiKamokuZandakaDataRow(0))
                         Next
                         shisanhyoHakushiA4MeisaiRow.KashikataHasseiGaku = sokei
                         If shisanhyoHakushiA4MeisaiRow.KashikataHasseiGaku < 0 Then
@@ -2062,7 +2062,7 @@ Public Class ZaiGtHokokushikiShisanhyoA4OutputCreateLogic
                         End If
                     End If
 
-                    shisanhyoHakushiA4MeisaiRow.TogetsuZandaka = GetKingakuFromGokei(sableftMonthIndex, sabrightMonthIndex, "Zandaka", gokeiKamokuZandakaDataRow(0))
+                    shisanhyoHakushiA4MeisaiRow.TogetsuZandaka = GetKingakuFromGokei(kaishiTsukisu, shuryoTsukisu, "Zandaka", gokeiKamokuZandakaDataRow(0))
 
                     If chohyoOrderExRowC.KamokuTotalSeifuKbn.Equals("M") Then
                         shisanhyoHakushiA4MeisaiRow.TogetsuZandaka = shisanhyoHakushiA4MeisaiRow.TogetsuZandaka * -1
@@ -2093,7 +2093,7 @@ Public Class ZaiGtHokokushikiShisanhyoA4OutputCreateLogic
                     End If
                 ElseIf shisanhyoInputData.ChohyoKbn = 1 Then
                     '残高
-                    shisanhyoHakushiA4MeisaiRow.ZengetsuZandaka = GetKingakuFromGokei(sableftMonthIndex, sabrightMonthIndex, "Zandaka", gokeiKamokuZandakaDataRow(0))
+                    shisanhyoHakushiA4MeisaiRow.ZengetsuZandaka = GetKingakuFromGokei(kaishiTsukisu, shuryoTsukisu, "Zandaka", gokeiKamokuZandakaDataRow(0))
 
                     If chohyoOrderExRowC.KamokuTotalSeifuKbn.Equals("M") Then
                         shisanhyoHakushiA4MeisaiRow.ZengetsuZandaka = shisanhyoHakushiA4MeisaiRow.ZengetsuZandaka * -1
@@ -2160,13 +2160,13 @@ Public Class ZaiGtHokokushikiShisanhyoA4OutputCreateLogic
 
         ' Fills a subaccount row. It copies table, group and layout from the parent row, takes
         ' signs from chohyoOrderExRowC, and always shows gross debits and credits.
-        Dim sableftMonthIndex As Integer, sabrightMonthIndex As Integer '集計開始月数、集計終了月数
+        Dim kaishiTsukisu As Integer, shuryoTsukisu As Integer '集計開始月数、集計終了月数
         If shisanhyoInputData.OutputRuiseki = 0 Then
-            sableftMonthIndex = tsukisu
-            sabrightMonthIndex = tsukisu
+            kaishiTsukisu = tsukisu
+            shuryoTsukisu = tsukisu
         ElseIf shisanhyoInputData.OutputRuiseki = 1 Then
-            sableftMonthIndex = tsukisu
-            sabrightMonthIndex = shisanhyoInputData.TsukisuTo
+            kaishiTsukisu = tsukisu
+            shuryoTsukisu = shisanhyoInputData.TsukisuTo
         End If
 
         shisanhyoHakushiA4MeisaiRowH.HyoKbn = shisanhyoHakushiA4MeisaiRow.HyoKbn                    '表区分
@@ -2185,10 +2185,10 @@ Public Class ZaiGtHokokushikiShisanhyoA4OutputCreateLogic
 
         '計算書区分により金額設定先を振り分ける
         If shisanhyoInputData.ChohyoKbn = 0 Then
-            If sableftMonthIndex = 1 Then
+            If kaishiTsukisu = 1 Then
                 shisanhyoHakushiA4MeisaiRowH.ZengetsuZandaka = kamokuZandakaDataRowH.KishuZandaka
             Else
-                shisanhyoHakushiA4MeisaiRowH.ZengetsuZandaka = GetKingakuFromKamoku(sableftMonthIndex - 1, sableftMonthIndex - 1, "Zandaka", kamokuZandakaDataRowH)
+                shisanhyoHakushiA4MeisaiRowH.ZengetsuZandaka = GetKingakuFromKamoku(kaishiTsukisu - 1, kaishiTsukisu - 1, "Zandaka", kamokuZandakaDataRowH)
             End If
 
             If chohyoOrderExRowC.KamokuTotalSeifuKbn.Equals("M") Then
@@ -2201,15 +2201,15 @@ Public Class ZaiGtHokokushikiShisanhyoA4OutputCreateLogic
             '対象月の発生額を加算していく
             Dim sokei As Decimal = 0
             ' Subaccounts ignore HasseiHyogenKbn and are never netted.
-            For k0 As Integer = sableftMonthIndex To sabrightMonthIndex
-                sokei = sokei + GetKingakuFromKamoku(sableftMonthIndex, k0, "KarikataHasseiGaku", kamokuZandakaDataRowH)
+            For k0 As Integer = kaishiTsukisu To shuryoTsukisu
+                sokei = sokei + GetKingakuFromKamoku(kaishiTsukisu, k0, "KarikataHasseiGaku", kamokuZandakaDataRowH)
 
             Next
             shisanhyoHakushiA4MeisaiRowH.KarikataHasseiGaku = sokei    '借方発生額
 
             sokei = 0
-            For k1 As Integer = sableftMonthIndex To sabrightMonthIndex
-                sokei = sokei + GetKingakuFromKamoku(sableftMonthIndex, k1, "KashikataHasseiGaku", kamokuZandakaDataRowH)
+            For k1 As Integer = kaishiTsukisu To shuryoTsukisu
+                sokei = sokei + GetKingakuFromKamoku(kaishiTsukisu, k1, "KashikataHasseiGaku", kamokuZandakaDataRowH)
             Next
             shisanhyoHakushiA4MeisaiRowH.KashikataHasseiGaku = sokei    '貸方発生額
 
