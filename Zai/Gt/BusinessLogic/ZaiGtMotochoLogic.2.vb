@@ -280,7 +280,7 @@ Partial Public Class ZaiGtMotochoLogic
 
         Dim cZaiMotochoResult_ As New CZaiMotochoResultData
         Dim tmpKamokuNaibuid As Integer
-        Dim tmpriTsuki As Integer = 0
+        Dim tmpTsukisu As Integer = 0
 
         ' Rows are expected in group order, because a balance resets whenever any key differs from
         ' the previous row.
@@ -291,42 +291,42 @@ Partial Public Class ZaiGtMotochoLogic
                     ' sub-account for 2, plus department for 3, and both for 4. The month is part
                     ' of every key, so balances restart each month. tmpSyoriKbn holds the previous
                     ' account code.
-                    If rowC_ZaiMotochoResult.JiKamokuCode <> tmpSyoriKbn OrElse rowC_ZaiMotochoResult.Tsukisuu <> tmpriTsuki Then
+                    If rowC_ZaiMotochoResult.JiKamokuCode <> tmpSyoriKbn OrElse rowC_ZaiMotochoResult.Tsukisuu <> tmpTsukisu Then
 
                         tmpSyoriKbn = rowC_ZaiMotochoResult.JiKamokuCode
                         tmpKamokuNaibuid = rowC_ZaiMotochoResult.JiKamokuNaibuID
-                        tmpriTsuki = rowC_ZaiMotochoResult.Tsukisuu
+                        tmpTsukisu = rowC_ZaiMotochoResult.Tsukisuu
                         tmpZandaka = 0
                         ' The sign rule is fetched once per group and applies to every row in that
                         ' group.
                         enzanKbn = GetKamokuSpecificInfo(userContext, motochoLogicData, tmpKamokuNaibuid, 0, "", 2)
                     End If
                 Case 2
-                    If rowC_ZaiMotochoResult.JiKamokuCode <> tmpSyoriKbn OrElse rowC_ZaiMotochoResult.JiHojoCode <> tmpHojoCode OrElse rowC_ZaiMotochoResult.Tsukisuu <> tmpriTsuki Then
+                    If rowC_ZaiMotochoResult.JiKamokuCode <> tmpSyoriKbn OrElse rowC_ZaiMotochoResult.JiHojoCode <> tmpHojoCode OrElse rowC_ZaiMotochoResult.Tsukisuu <> tmpTsukisu Then
                         tmpSyoriKbn = rowC_ZaiMotochoResult.JiKamokuCode
                         tmpHojoCode = rowC_ZaiMotochoResult.JiHojoCode
                         tmpKamokuNaibuid = rowC_ZaiMotochoResult.JiKamokuNaibuID
-                        tmpriTsuki = rowC_ZaiMotochoResult.Tsukisuu
+                        tmpTsukisu = rowC_ZaiMotochoResult.Tsukisuu
                         tmpZandaka = 0
                         enzanKbn = GetKamokuSpecificInfo(userContext, motochoLogicData, tmpKamokuNaibuid, 0, "", 2)
                     End If
                 Case 3
-                    If rowC_ZaiMotochoResult.JiBumonCode <> tmpBumonCode OrElse rowC_ZaiMotochoResult.JiKamokuCode <> tmpSyoriKbn OrElse rowC_ZaiMotochoResult.Tsukisuu <> tmpriTsuki Then
+                    If rowC_ZaiMotochoResult.JiBumonCode <> tmpBumonCode OrElse rowC_ZaiMotochoResult.JiKamokuCode <> tmpSyoriKbn OrElse rowC_ZaiMotochoResult.Tsukisuu <> tmpTsukisu Then
                         tmpSyoriKbn = rowC_ZaiMotochoResult.JiKamokuCode
                         tmpBumonCode = rowC_ZaiMotochoResult.JiBumonCode
                         tmpKamokuNaibuid = rowC_ZaiMotochoResult.JiKamokuNaibuID
-                        tmpriTsuki = rowC_ZaiMotochoResult.Tsukisuu
+                        tmpTsukisu = rowC_ZaiMotochoResult.Tsukisuu
                         tmpZandaka = 0
                         enzanKbn = GetKamokuSpecificInfo(userContext, motochoLogicData, tmpKamokuNaibuid, 0, "", 2)
                     End If
                 Case 4
-                    If rowC_ZaiMotochoResult.JiBumonCode <> tmpBumonCode OrElse rowC_ZaiMotochoResult.JiKamokuCode <> tmpSyoriKbn OrElse rowC_ZaiMotochoResult.JiHojoCode <> tmpHojoCode OrElse rowC_ZaiMotochoResult.Tsukisuu <> tmpriTsuki Then
+                    If rowC_ZaiMotochoResult.JiBumonCode <> tmpBumonCode OrElse rowC_ZaiMotochoResult.JiKamokuCode <> tmpSyoriKbn OrElse rowC_ZaiMotochoResult.JiHojoCode <> tmpHojoCode OrElse rowC_ZaiMotochoResult.Tsukisuu <> tmpTsukisu Then
                         '集計単位が変わったとき
                         tmpSyoriKbn = rowC_ZaiMotochoResult.JiKamokuCode
                         tmpHojoCode = rowC_ZaiMotochoResult.JiHojoCode
                         tmpBumonCode = rowC_ZaiMotochoResult.JiBumonCode
                         tmpKamokuNaibuid = rowC_ZaiMotochoResult.JiKamokuNaibuID
-                        tmpriTsuki = rowC_ZaiMotochoResult.Tsukisuu
+                        tmpTsukisu = rowC_ZaiMotochoResult.Tsukisuu
                         tmpZandaka = 0
                         enzanKbn = GetKamokuSpecificInfo(userContext, motochoLogicData, tmpKamokuNaibuid, 0, "", 2)
                     End If
