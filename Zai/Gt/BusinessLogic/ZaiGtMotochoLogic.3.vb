@@ -48,7 +48,7 @@ Partial Public Class ZaiGtMotochoLogic
         Dim changeCompareCol1 As Integer = 0        ' 前データの改ページ区分
         Dim firstSyubetsuData As Boolean = True     ' 最初の月計データのフラグ
         Dim i As Integer = 0
-        Dim motogyo As Integer                      ' 月数
+        Dim motoTsukisuu As Integer                      ' 月数
         Dim jiPageFrom As Integer                   ' 出力範囲区分
         Dim tmpPageFrom As Integer
         Dim dateChangeFlg As Boolean                ' 処理を飛ばすデータのフラグ
@@ -105,7 +105,7 @@ Partial Public Class ZaiGtMotochoLogic
         dateChangeFlg = False
         ' Holds the month count of the current group; a different Tsukisuu on the next row signals
         ' a month change.
-        motogyo = cZaiMotochoResult.C_ZaiMotochoResult(i).Tsukisuu
+        motoTsukisuu = cZaiMotochoResult.C_ZaiMotochoResult(i).Tsukisuu
 
         ' jiPageFrom states: 0 not yet in range, 1 output, 2 past the end. With no start page, or
         ' for SyoriKbn 3 and 4, it starts at 1 and every row is output.
@@ -232,14 +232,14 @@ Partial Public Class ZaiGtMotochoLogic
                     Case 1
                         If nextMotocho.JiKamokuCode <> preShowKamokuCode Then
                             changeCompareCol3 = 1
-                        ElseIf nextMotocho.Tsukisuu <> motogyo Then
+                        ElseIf nextMotocho.Tsukisuu <> motoTsukisuu Then
                             ' Moving from posting rows to summary rows above 20 (other than 27) is
-                            ' not a month break, even when Tsukisuu differs; motogyo moves on to
+                            ' not a month break, even when Tsukisuu differs; motoTsukisuu moves on to
                             ' the next row's month.
                             If preMotocho.Syubetsu < 20 OrElse preMotocho.Syubetsu = 27 Then
                                 If 20 < nextMotocho.Syubetsu AndAlso Not nextMotocho.Syubetsu = 27 Then
                                     changeCompareCol3 = 0
-                                    motogyo = nextMotocho.Tsukisuu
+                                    motoTsukisuu = nextMotocho.Tsukisuu
                                 Else
                                     changeCompareCol3 = 2
                                 End If
@@ -253,10 +253,10 @@ Partial Public Class ZaiGtMotochoLogic
                     Case 2
                         If nextMotocho.JiKamokuCode <> preShowKamokuCode OrElse nextMotocho.JiHojoCode <> preShowHojoCode Then
                             changeCompareCol3 = 1
-                        ElseIf nextMotocho.Tsukisuu <> motogyo Then
+                        ElseIf nextMotocho.Tsukisuu <> motoTsukisuu Then
                             If preMotocho.Syubetsu < 20 AndAlso 20 < nextMotocho.Syubetsu Then
                                 changeCompareCol3 = 0
-                                motogyo = nextMotocho.Tsukisuu
+                                motoTsukisuu = nextMotocho.Tsukisuu
                             Else
                                 changeCompareCol3 = 2
                             End If
@@ -268,10 +268,10 @@ Partial Public Class ZaiGtMotochoLogic
                     Case 3
                         If nextMotocho.JiBumonCode <> preShowBumonCode OrElse nextMotocho.JiKamokuCode <> preShowKamokuCode Then
                             changeCompareCol3 = 1
-                        ElseIf nextMotocho.Tsukisuu <> motogyo Then
+                        ElseIf nextMotocho.Tsukisuu <> motoTsukisuu Then
                             If preMotocho.Syubetsu < 20 AndAlso 20 < nextMotocho.Syubetsu Then
                                 changeCompareCol3 = 0
-                                motogyo = nextMotocho.Tsukisuu
+                                motoTsukisuu = nextMotocho.Tsukisuu
                             Else
                                 changeCompareCol3 = 2
                             End If
@@ -282,10 +282,10 @@ Partial Public Class ZaiGtMotochoLogic
                     Case 4
                         If nextMotocho.JiBumonCode <> preShowBumonCode OrElse nextMotocho.JiKamokuCode <> preShowKamokuCode OrElse nextMotocho.JiHojoCode <> preShowHojoCode Then
                             changeCompareCol3 = 1
-                        ElseIf nextMotocho.Tsukisuu <> motogyo Then
+                        ElseIf nextMotocho.Tsukisuu <> motoTsukisuu Then
                             If preMotocho.Syubetsu < 20 AndAlso 20 < nextMotocho.Syubetsu Then
                                 changeCompareCol3 = 0
-                                motogyo = nextMotocho.Tsukisuu
+                                motoTsukisuu = nextMotocho.Tsukisuu
                             Else
                                 changeCompareCol3 = 2
                             End If
@@ -309,7 +309,7 @@ Partial Public Class ZaiGtMotochoLogic
 
                             ' In month 13 the break comes two lines earlier when the next row is a
                             ' summary row 21 to 26 or above 29.
-                            If motogyo = KessanTsuki AndAlso pageKeikaGyo = pageGyosuu - 2 Then
+                            If motoTsukisuu = KessanTsuki AndAlso pageKeikaGyo = pageGyosuu - 2 Then
                                 If preMotocho.Syubetsu < 20 OrElse preMotocho.Syubetsu = 27 OrElse (preMotocho.Syubetsu = 28) Then
                                     If nextMotocho.Syubetsu > 20 Then
                                         If nextMotocho.Syubetsu < 27 OrElse nextMotocho.Syubetsu > 29 Then
@@ -319,7 +319,7 @@ Partial Public Class ZaiGtMotochoLogic
                                 End If
                             End If
 
-                            If motogyo = KessanTsuki AndAlso pageKeikaGyo = pageGyosuu - 1 Then
+                            If motoTsukisuu = KessanTsuki AndAlso pageKeikaGyo = pageGyosuu - 1 Then
                                 If preMotocho.Syubetsu = 20 Then
                                     If nextMotocho.Syubetsu <> 30 Then
                                         changeCompareCol3 = 3
@@ -417,7 +417,7 @@ Partial Public Class ZaiGtMotochoLogic
                         ' each time to avoid leftovers from the previous one.
                         motochoTable.Syubetsu = changeCompareCol2
                         motochoTable.DenpyoDate = preMotocho.DenpyoDate
-                        motochoTable.Tsukisuu = motogyo
+                        motochoTable.Tsukisuu = motoTsukisuu
                         motochoTable.JiKamokuNaibuID = preShowKamokuNaibuID
                         motochoTable.JiHojoNaibuID = preShowHojoNaibuID
                         motochoTable.JiBumonNaibuID = preShowBumonNaibuID
@@ -489,7 +489,7 @@ Partial Public Class ZaiGtMotochoLogic
 
                         motochoTable.Syubetsu = 81
                         motochoTable.DenpyoDate = preMotocho.DenpyoDate
-                        motochoTable.Tsukisuu = motogyo
+                        motochoTable.Tsukisuu = motoTsukisuu
                         motochoTable.JiKamokuNaibuID = preShowKamokuNaibuID
                         motochoTable.JiHojoNaibuID = preShowHojoNaibuID
                         motochoTable.JiBumonNaibuID = preShowBumonNaibuID
@@ -579,7 +579,7 @@ Partial Public Class ZaiGtMotochoLogic
 
                         motochoTable.Syubetsu = 99
                         motochoTable.DenpyoDate = preMotocho.DenpyoDate
-                        motochoTable.Tsukisuu = motogyo
+                        motochoTable.Tsukisuu = motoTsukisuu
                         motochoTable.JiKamokuNaibuID = preShowKamokuNaibuID
                         motochoTable.JiHojoNaibuID = preShowHojoNaibuID
                         motochoTable.JiBumonNaibuID = preShowBumonNaibuID
@@ -632,19 +632,19 @@ Partial Public Class ZaiGtMotochoLogic
                     Case 1
                         preShowKamokuCode = cZaiMotochoResult.C_ZaiMotochoResult(i).JiKamokuCode
                         preShowKamokuNaibuID = cZaiMotochoResult.C_ZaiMotochoResult(i).JiKamokuNaibuID
-                        motogyo = cZaiMotochoResult.C_ZaiMotochoResult(i).Tsukisuu
+                        motoTsukisuu = cZaiMotochoResult.C_ZaiMotochoResult(i).Tsukisuu
                     Case 2
                         preShowKamokuCode = cZaiMotochoResult.C_ZaiMotochoResult(i).JiKamokuCode
                         preShowHojoCode = cZaiMotochoResult.C_ZaiMotochoResult(i).JiHojoCode
                         preShowKamokuNaibuID = cZaiMotochoResult.C_ZaiMotochoResult(i).JiKamokuNaibuID
                         preShowHojoNaibuID = cZaiMotochoResult.C_ZaiMotochoResult(i).JiHojoNaibuID
-                        motogyo = cZaiMotochoResult.C_ZaiMotochoResult(i).Tsukisuu
+                        motoTsukisuu = cZaiMotochoResult.C_ZaiMotochoResult(i).Tsukisuu
                     Case 3
                         preShowKamokuCode = cZaiMotochoResult.C_ZaiMotochoResult(i).JiKamokuCode
                         preShowBumonCode = cZaiMotochoResult.C_ZaiMotochoResult(i).JiBumonCode
                         preShowKamokuNaibuID = cZaiMotochoResult.C_ZaiMotochoResult(i).JiKamokuNaibuID
                         preShowBumonNaibuID = cZaiMotochoResult.C_ZaiMotochoResult(i).JiBumonNaibuID
-                        motogyo = cZaiMotochoResult.C_ZaiMotochoResult(i).Tsukisuu
+                        motoTsukisuu = cZaiMotochoResult.C_ZaiMotochoResult(i).Tsukisuu
                     Case 4
                         preShowKamokuCode = cZaiMotochoResult.C_ZaiMotochoResult(i).JiKamokuCode
                         preShowHojoCode = cZaiMotochoResult.C_ZaiMotochoResult(i).JiHojoCode
@@ -652,7 +652,7 @@ Partial Public Class ZaiGtMotochoLogic
                         preShowKamokuNaibuID = cZaiMotochoResult.C_ZaiMotochoResult(i).JiKamokuNaibuID
                         preShowHojoNaibuID = cZaiMotochoResult.C_ZaiMotochoResult(i).JiHojoNaibuID
                         preShowBumonNaibuID = cZaiMotochoResult.C_ZaiMotochoResult(i).JiBumonNaibuID
-                        motogyo = cZaiMotochoResult.C_ZaiMotochoResult(i).Tsukisuu
+                        motoTsukisuu = cZaiMotochoResult.C_ZaiMotochoResult(i).Tsukisuu
                 End Select
                 kamokuTaishakuKbn = Me.GetKamokuSpecificInfo(userContext, zaiGtMotochoLogic, preShowKamokuNaibuID, 0, "", Zai.Fw.Data.ZaiKanjoKamokuData.KariKashiKbnType)
                 ' A group change restarts the balance at zero and lets the group's first balance
