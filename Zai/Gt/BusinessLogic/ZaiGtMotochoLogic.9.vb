@@ -326,23 +326,23 @@ Partial Public Class ZaiGtMotochoLogic
         ' Only the first entry row is read, and the output row at index setteimaisu must
         ' already exist. An empty entry table or a short result table fails before any field
         ' is set.
-        Dim tanninsatsjoRow As CZaiTannitsuInfoData.C_ZaiTannitsuInfoRow = cZaiTannitsuInfo.C_ZaiTannitsuInfo(0)
+        Dim tannitsuInfoRow As CZaiTannitsuInfoData.C_ZaiTannitsuInfoRow = cZaiTannitsuInfo.C_ZaiTannitsuInfo(0)
 
         ' 出力データの行を取得
         Dim row As CZaiMotochoResultData.C_ZaiMotochoResultRow = cZaiMotochoResult.C_ZaiMotochoResult(setteimaisu)
 
-        row.KessanKbn = tanninsatsjoRow.KessanKbn
-        row.NaibuTorihikiKbn = tanninsatsjoRow.NaibuTorihikiKbn
-        row.DenpyoNumber = tanninsatsjoRow.DenpyoNumber
+        row.KessanKbn = tannitsuInfoRow.KessanKbn
+        row.NaibuTorihikiKbn = tannitsuInfoRow.NaibuTorihikiKbn
+        row.DenpyoNumber = tannitsuInfoRow.DenpyoNumber
 
-        row.NDenpyoDate = tanninsatsjoRow.NDenpyoDate
-        row.NTekiyo = tanninsatsjoRow.NTekiyo
-        row.NTokureiName = tanninsatsjoRow.NTokureiName
+        row.NDenpyoDate = tannitsuInfoRow.NDenpyoDate
+        row.NTekiyo = tannitsuInfoRow.NTekiyo
+        row.NTokureiName = tannitsuInfoRow.NTokureiName
 
-        row.NKakuninMarkNaibuID = tanninsatsjoRow.NKakuninMarkNaibuID
+        row.NKakuninMarkNaibuID = tannitsuInfoRow.NKakuninMarkNaibuID
         row.IsMenzei = IsMenzei
 
-        row.Tsukisuu = tanninsatsjoRow.Tsukisu
+        row.Tsukisuu = tannitsuInfoRow.Tsukisu
 
         ' Debit and credit amounts stay null for outside rows. The entry amount goes to
         ' NOutsideKingaku at the end instead.
@@ -351,8 +351,8 @@ Partial Public Class ZaiGtMotochoLogic
         row.SetZandakaNull()
 
         '契約時データにもkanjoKamokuData.M_ZaiKanjoKamokuに存在するが使われていない科目が入っている
-        row.NJiKamokuNaibuID = tanninsatsjoRow.NKariKamokuNaibuID
-        Dim hitjikamokuRow = kanjoKamokuData.M_ZaiKanjoKamoku.FirstOrDefault(Function(x) x.KamokuNaibuID = tanninsatsjoRow.KariKamokuNaibuID)
+        row.NJiKamokuNaibuID = tannitsuInfoRow.NKariKamokuNaibuID
+        Dim hitjikamokuRow = kanjoKamokuData.M_ZaiKanjoKamoku.FirstOrDefault(Function(x) x.KamokuNaibuID = tannitsuInfoRow.KariKamokuNaibuID)
 
         If hitjikamokuRow IsNot Nothing Then
             row.NJiKamokuCode = hitjikamokuRow.NKamokuCode
@@ -365,37 +365,37 @@ Partial Public Class ZaiGtMotochoLogic
             ' The fallback fills JiKamokuCodeChar from the numeric code, padded to four
             ' characters. For example, code 123 becomes "123 ". The usage flags go false, so
             ' the sub-account and department below are cleared.
-            row.NJiKamokuCode = tanninsatsjoRow.NKariKamokuCode
+            row.NJiKamokuCode = tannitsuInfoRow.NKariKamokuCode
             ' The padded fallback writes JiKamokuCodeChar, not the N-prefixed field used when
             ' the account is found.
-            row.JiKamokuCodeChar = tanninsatsjoRow.KariKamokuCode.ToString().PadRight(4)
-            row.NJiHyojiName = tanninsatsjoRow.NKariKamokuName
+            row.JiKamokuCodeChar = tannitsuInfoRow.KariKamokuCode.ToString().PadRight(4)
+            row.NJiHyojiName = tannitsuInfoRow.NKariKamokuName
             row.JiHojoShiyoKbn = False
             row.JiBumonShiyoKbn = False
             row.JiProjectShiyoKbn = False
         End If
 
-        row.NJiHojoNaibuID = tanninsatsjoRow.NKariHojoNaibuID
+        row.NJiHojoNaibuID = tannitsuInfoRow.NKariHojoNaibuID
         ' Sub-account code and name survive only when the account uses sub-accounts. Otherwise
         ' they are nulled even if the entry carries them.
         If (row.JiHojoShiyoKbn = True) Then
-            row.NJiHojoCode = tanninsatsjoRow.NKariHojoCode
-            row.NJiHojoHyojiName = tanninsatsjoRow.NKariHojoName
+            row.NJiHojoCode = tannitsuInfoRow.NKariHojoCode
+            row.NJiHojoHyojiName = tannitsuInfoRow.NKariHojoName
         Else
             row.SetJiHojoCodeNull()
             row.SetJiHojoHyojiNameNull()
         End If
         Dim hitJiKomonBumon As CmmZaiKomonsakiBumonInfoData.M_CmmZaiKomonsakiBumonInfoRow
 
-        row.NJiBumonNaibuID = tanninsatsjoRow.NKariBumonNaibuID
+        row.NJiBumonNaibuID = tannitsuInfoRow.NKariBumonNaibuID
 
         ' Department data is kept when the account uses departments or projects. The code
         ' comes from the entry and the name from the department master. A missing master row
         ' nulls only the name and keeps the ID and code.
         If row.JiBumonShiyoKbn OrElse row.JiProjectShiyoKbn Then
             hitJiKomonBumon = zaiBumon.M_CmmZaiKomonsakiBumonInfo. _
-                FindByJimushoIDNaibuIDBumonNaibuID(userContext.JimushoID, userContext.Komonsaki.NaibuID, tanninsatsjoRow.KariBumonNaibuID)
-            row.NJiBumonCode = tanninsatsjoRow.NKariBumonCode
+                FindByJimushoIDNaibuIDBumonNaibuID(userContext.JimushoID, userContext.Komonsaki.NaibuID, tannitsuInfoRow.KariBumonNaibuID)
+            row.NJiBumonCode = tannitsuInfoRow.NKariBumonCode
             row.NJiBumonName = If(hitJiKomonBumon Is Nothing, DirectCast(DBNull.Value, Object), hitJiKomonBumon.NBumonName)
         Else
             row.SetJiBumonNaibuIDNull()
@@ -403,13 +403,13 @@ Partial Public Class ZaiGtMotochoLogic
             row.SetJiBumonNameNull()
         End If
 
-        row.NJiInputKbn = tanninsatsjoRow.NKariInputKbn
-        row.NJiZeiritsuKbn = tanninsatsjoRow.NKariZeiritsuKbn
-        row.NJiKazeiKbn = tanninsatsjoRow.NKariKazeiKbn
-        row.NJiKazeiKbnName = tanninsatsjoRow.NKariKazeiKbnName
-        row.NJiSeikyuKbn = tanninsatsjoRow.NKariSeikyuKbn
-        row.NJiSeikyuKbnCode = tanninsatsjoRow.NKariSeikyuKbnCode
-        row.NJiSeikyuKbnName = tanninsatsjoRow.NKariSeikyuKbnName
+        row.NJiInputKbn = tannitsuInfoRow.NKariInputKbn
+        row.NJiZeiritsuKbn = tannitsuInfoRow.NKariZeiritsuKbn
+        row.NJiKazeiKbn = tannitsuInfoRow.NKariKazeiKbn
+        row.NJiKazeiKbnName = tannitsuInfoRow.NKariKazeiKbnName
+        row.NJiSeikyuKbn = tannitsuInfoRow.NKariSeikyuKbn
+        row.NJiSeikyuKbnCode = tannitsuInfoRow.NKariSeikyuKbnCode
+        row.NJiSeikyuKbnName = tannitsuInfoRow.NKariSeikyuKbnName
 
         '入力区分の名称の取得
         Dim hitInputKbnName As ZaiKbnNameInfoData.M_ZaiKbnNameInfoRow = inputKbnNameData.M_ZaiKbnNameInfo.
@@ -450,8 +450,8 @@ Partial Public Class ZaiGtMotochoLogic
         row.JiGedanZeiritsuKbnName = ""
 
         '相手(貸)科目
-        row.NAiteKamokuNaibuID = tanninsatsjoRow.NKashiKamokuNaibuID
-        Dim hitAiteKamoku = kanjoKamokuData.M_ZaiKanjoKamoku.FirstOrDefault(Function(x) x.KamokuNaibuID = tanninsatsjoRow.KashiKamokuNaibuID)
+        row.NAiteKamokuNaibuID = tannitsuInfoRow.NKashiKamokuNaibuID
+        Dim hitAiteKamoku = kanjoKamokuData.M_ZaiKanjoKamoku.FirstOrDefault(Function(x) x.KamokuNaibuID = tannitsuInfoRow.KashiKamokuNaibuID)
 
         If hitAiteKamoku IsNot Nothing Then
             row.NAiteKamokuCode = hitAiteKamoku.NKamokuCode
@@ -461,21 +461,21 @@ Partial Public Class ZaiGtMotochoLogic
             row.AiteBumonShiyoKbn = hitAiteKamoku.BumonShiyoKbn
             row.AiteProjectShiyoKbn = hitAiteKamoku.ProjectShiyoKbn
         Else
-            row.NAiteKamokuCode = tanninsatsjoRow.NKashiKamokuCode
-            row.AiteKamokuCodeChar = tanninsatsjoRow.KashiKamokuCode.ToString().PadRight(4)
-            row.NAiteHyojiName = tanninsatsjoRow.NKashiKamokuName
+            row.NAiteKamokuCode = tannitsuInfoRow.NKashiKamokuCode
+            row.AiteKamokuCodeChar = tannitsuInfoRow.KashiKamokuCode.ToString().PadRight(4)
+            row.NAiteHyojiName = tannitsuInfoRow.NKashiKamokuName
             row.AiteHojoShiyoKbn = False
             row.AiteBumonShiyoKbn = False
             row.AiteProjectShiyoKbn = False
         End If
 
         '補助
-        row.NAiteHojoNaibuID = tanninsatsjoRow.NKashiHojoNaibuID
+        row.NAiteHojoNaibuID = tannitsuInfoRow.NKashiHojoNaibuID
         ' The same sub-account rule as the own side applies, driven by the opposite account's
         ' usage flag.
         If (row.AiteHojoShiyoKbn = True) Then
-            row.NAiteHojoCode = tanninsatsjoRow.NKashiHojoCode
-            row.NAiteHojoHyojiName = tanninsatsjoRow.NKashiHojoName
+            row.NAiteHojoCode = tannitsuInfoRow.NKashiHojoCode
+            row.NAiteHojoHyojiName = tannitsuInfoRow.NKashiHojoName
         Else
             row.SetAiteHojoCodeNull()
             row.SetAiteHojoHyojiNameNull()
@@ -484,12 +484,12 @@ Partial Public Class ZaiGtMotochoLogic
         ' 部門
         Dim hitAiteKomonBumon As CmmZaiKomonsakiBumonInfoData.M_CmmZaiKomonsakiBumonInfoRow
 
-        row.NAiteBumonNaibuID = tanninsatsjoRow.NKashiBumonNaibuID
+        row.NAiteBumonNaibuID = tannitsuInfoRow.NKashiBumonNaibuID
         ' On the opposite side, both code and name come from the master. A missing master row
         ' nulls the ID, code and name alike, unlike the own side.
         If row.AiteBumonShiyoKbn OrElse row.AiteProjectShiyoKbn Then
             hitAiteKomonBumon = zaiBumon.M_CmmZaiKomonsakiBumonInfo. _
-                FindByJimushoIDNaibuIDBumonNaibuID(userContext.JimushoID, userContext.Komonsaki.NaibuID, tanninsatsjoRow.KashiBumonNaibuID)
+                FindByJimushoIDNaibuIDBumonNaibuID(userContext.JimushoID, userContext.Komonsaki.NaibuID, tannitsuInfoRow.KashiBumonNaibuID)
             If hitAiteKomonBumon IsNot Nothing Then
                 row.NAiteBumonCode = hitAiteKomonBumon.NBumonCode
                 row.NAiteBumonName = hitAiteKomonBumon.NBumonName
@@ -504,15 +504,15 @@ Partial Public Class ZaiGtMotochoLogic
             row.SetAiteBumonNameNull()
         End If
 
-        row.NAiteInputKbn = tanninsatsjoRow.NKashiInputKbn
-        row.NAiteInputKbnName = tanninsatsjoRow.NKashiInputKbnName
-        row.NAiteZeiritsuKbn = tanninsatsjoRow.NKashiZeiritsuKbn
-        row.NAiteZeiritsuKbnName = tanninsatsjoRow.NKashiZeiritsuKbnName
-        row.NAiteKazeiKbn = tanninsatsjoRow.NKashiKazeiKbn
-        row.NAiteKazeiKbnName2 = tanninsatsjoRow.NKashiKazeiKbnName
-        row.NAiteSeikyuKbn = tanninsatsjoRow.NKashiSeikyuKbn
-        row.NAiteSeikyuKbnCode = tanninsatsjoRow.NKashiSeikyuKbnCode
-        row.NAiteSeikyuKbnName = tanninsatsjoRow.NKashiSeikyuKbnName
+        row.NAiteInputKbn = tannitsuInfoRow.NKashiInputKbn
+        row.NAiteInputKbnName = tannitsuInfoRow.NKashiInputKbnName
+        row.NAiteZeiritsuKbn = tannitsuInfoRow.NKashiZeiritsuKbn
+        row.NAiteZeiritsuKbnName = tannitsuInfoRow.NKashiZeiritsuKbnName
+        row.NAiteKazeiKbn = tannitsuInfoRow.NKashiKazeiKbn
+        row.NAiteKazeiKbnName2 = tannitsuInfoRow.NKashiKazeiKbnName
+        row.NAiteSeikyuKbn = tannitsuInfoRow.NKashiSeikyuKbn
+        row.NAiteSeikyuKbnCode = tannitsuInfoRow.NKashiSeikyuKbnCode
+        row.NAiteSeikyuKbnName = tannitsuInfoRow.NKashiSeikyuKbnName
 
         '入力区分の名称の取得
         hitInputKbnName = _
@@ -542,9 +542,9 @@ Partial Public Class ZaiGtMotochoLogic
         End If
 
         '付箋題名
-        row.NFusenTitle = tanninsatsjoRow.NFusenTitle
+        row.NFusenTitle = tannitsuInfoRow.NFusenTitle
         '付箋色
-        row.NFusenColorKbn = tanninsatsjoRow.NFusenColorKbn
+        row.NFusenColorKbn = tannitsuInfoRow.NFusenColorKbn
 
         '付箋色名称
         Dim hitFusenColorNameData As ZaiKbnNameInfoData.M_ZaiKbnNameInfoRow = _
@@ -559,7 +559,7 @@ Partial Public Class ZaiGtMotochoLogic
 
         ' 外部データであること
         row.IsOutsideData = True
-        row.NOutsideKingaku = tanninsatsjoRow.NKingaku
+        row.NOutsideKingaku = tannitsuInfoRow.NKingaku
         row.IsFilterEdit = True
 
 
