@@ -58,45 +58,45 @@ Partial Public Class ZaiGtMotochoLogic
 
         Dim karibaraiSyouhizeiTsukisu As Integer
         Dim karibaraiAfterSyouhizeiTsukisu As Integer
-        Dim tougetsuKingaku As Integer = 0
+        Dim beforeTsukisuu As Integer = 0
 
         ' Clone copies only the schema, so the result starts empty and is filled row by row in the
         ' loop below.
         Dim motoResultDataTemp As CZaiMotochoResultData = CType(reCalcData.MotochoBeforeDs.Clone, CZaiMotochoResultData)
         ' The before entry must have at least one row. Its serial number identifies the entry's
         ' old detail row in the ledger.
-        Dim zenzenzenSerialNumberT = reCalcData.TanitsuBeforeDs.C_ZaiTannitsuInfo(0).SerialNumber
-        Dim zenzenzenShiwakeBangouT = reCalcData.TanitsuBeforeDs.C_ZaiTannitsuInfo(0).InputSortNumber
-        Dim zenzenzenDenpyoDateT = reCalcData.TanitsuBeforeDs.C_ZaiTannitsuInfo(0).DenpyoDate
-        Dim zenzenzenDenpyoNumberT = reCalcData.TanitsuBeforeDs.C_ZaiTannitsuInfo(0).DenpyoNumber
+        Dim beforeSerialNumber = reCalcData.TanitsuBeforeDs.C_ZaiTannitsuInfo(0).SerialNumber
+        Dim beforeShiwakeBangou = reCalcData.TanitsuBeforeDs.C_ZaiTannitsuInfo(0).InputSortNumber
+        Dim beforeDenpyoDate = reCalcData.TanitsuBeforeDs.C_ZaiTannitsuInfo(0).DenpyoDate
+        Dim beforeDenpyoNumber = reCalcData.TanitsuBeforeDs.C_ZaiTannitsuInfo(0).DenpyoNumber
         Dim choboKamokuNaibuID = reCalcData.ChoboKamokuNaibuID
         Dim choboHojoNaibuID = reCalcData.ChoboHojoNaibuID
         Dim choboBumonNaibuID = reCalcData.ChoboBumonNaibuID
         Dim isBeforeOutsideData As Boolean = False
         ' The old detail row (Syubetsu 10) gives the month the entry was posted in and whether it
-        ' was outside data. If that row is not found, tougetsuKingaku stays 0, and any after month
+        ' was outside data. If that row is not found, beforeTsukisuu stays 0, and any after month
         ' then counts as a month change.
-        Dim rows = CType(reCalcData.MotochoBeforeDs.C_ZaiMotochoResult.Select(String.Format("Syubetsu = 10 AND SerialNumber = {0}", zenzenzenSerialNumberT)), CZaiMotochoResultData.C_ZaiMotochoResultRow())
+        Dim rows = CType(reCalcData.MotochoBeforeDs.C_ZaiMotochoResult.Select(String.Format("Syubetsu = 10 AND SerialNumber = {0}", beforeSerialNumber)), CZaiMotochoResultData.C_ZaiMotochoResultRow())
         If rows.Length > 0 Then
-            tougetsuKingaku = rows(0).Tsukisuu
+            beforeTsukisuu = rows(0).Tsukisuu
             isBeforeOutsideData = rows(0).IsOutsideData
         End If
         rows = Nothing
 
         ' The after sort keys default to the before values. They are replaced below when an after
         ' ledger row exists and the entry was not deleted.
-        Dim zenzenzenShiwakeBangouA = reCalcData.TanitsuBeforeDs.C_ZaiTannitsuInfo(0).InputSortNumber
-        Dim zenzenzenDenpyoDateA = reCalcData.TanitsuBeforeDs.C_ZaiTannitsuInfo(0).DenpyoDate
-        Dim zenzenzenDenpyoNumberA = reCalcData.TanitsuBeforeDs.C_ZaiTannitsuInfo(0).DenpyoNumber
+        Dim afterShiwakeBangou = reCalcData.TanitsuBeforeDs.C_ZaiTannitsuInfo(0).InputSortNumber
+        Dim afterDenpyoDate = reCalcData.TanitsuBeforeDs.C_ZaiTannitsuInfo(0).DenpyoDate
+        Dim afterDenpyoNumber = reCalcData.TanitsuBeforeDs.C_ZaiTannitsuInfo(0).DenpyoNumber
 
         Dim isAfterOutsideData As Boolean = False
         ' A deleted entry, or one with no after rows, leaves afterCount and userTsukisuTemp at 0.
         ' That skips all after-side work and gives move kind 0.
         If 0 < reCalcData.MotochoAfterDs.C_ZaiMotochoResult.Count AndAlso _
             Not reCalcData.TanitsuAfterDs.C_ZaiTannitsuInfo(0).DeleteKbn Then
-            zenzenzenShiwakeBangouA = reCalcData.MotochoAfterDs.C_ZaiMotochoResult(0).InputSortNumber
-            zenzenzenDenpyoDateA = reCalcData.MotochoAfterDs.C_ZaiMotochoResult(0).DenpyoDate
-            zenzenzenDenpyoNumberA = reCalcData.MotochoAfterDs.C_ZaiMotochoResult(0).DenpyoNumber
+            afterShiwakeBangou = reCalcData.MotochoAfterDs.C_ZaiMotochoResult(0).InputSortNumber
+            afterDenpyoDate = reCalcData.MotochoAfterDs.C_ZaiMotochoResult(0).DenpyoDate
+            afterDenpyoNumber = reCalcData.MotochoAfterDs.C_ZaiMotochoResult(0).DenpyoNumber
 
             isAfterOutsideData = reCalcData.MotochoAfterDs.C_ZaiMotochoResult(0).IsOutsideData
 
@@ -112,8 +112,8 @@ Partial Public Class ZaiGtMotochoLogic
             ' the move kind becomes 0.
             If 0 < tsukisuURow.Length Then
                 ' MotoYY takes the era year of the period end date, not of the slip date.
-                Dim sengetsuYYLong As JapaneseEra = New DateUtil().ToJapaneseEra(tsukisuURow(0).KikanTo)
-                Dim sengetsuYears As Integer = sengetsuYYLong.Year
+                Dim afterYYLong As JapaneseEra = New DateUtil().ToJapaneseEra(tsukisuURow(0).KikanTo)
+                Dim afterYears As Integer = afterYYLong.Year
                 reCalcData.MotochoAfterDs.C_ZaiMotochoResult(0).Tsukisuu = tsukisuURow(0).Tsukisu
                 userTsukisuTemp = tsukisuURow(0).Tsukisu
                 ' The period start dates any new carry-forward or monthly total row. The period
@@ -121,7 +121,7 @@ Partial Public Class ZaiGtMotochoLogic
                 newDtTemp = tsukisuURow(0).KikanFrom '起算日
                 newDt = tsukisuURow(0).KikanTo '終期日
                 newSn = tsukisuURow(0).Tsuki '月
-                reCalcData.MotochoAfterDs.C_ZaiMotochoResult(0).MotoYY = sengetsuYears
+                reCalcData.MotochoAfterDs.C_ZaiMotochoResult(0).MotoYY = afterYears
                 ' Month and day are each right-aligned to two characters and joined by a dot.
                 ' Example: 5 April gives " 4. 5", and 25 December gives "12.25".
                 reCalcData.MotochoAfterDs.C_ZaiMotochoResult(0).MotoMMDD = Strings.Right(Space(1) & (Month(reCalcData.MotochoAfterDs.C_ZaiMotochoResult(0).DenpyoDate)).ToString, 2) & "." & Strings.Right(Space(1) & (Day(reCalcData.MotochoAfterDs.C_ZaiMotochoResult(0).DenpyoDate)).ToString, 2)
@@ -131,7 +131,7 @@ Partial Public Class ZaiGtMotochoLogic
                 ' A second after row gets the same period and year as the first.
                 If 1 < reCalcData.MotochoAfterDs.C_ZaiMotochoResult.Count Then
                     reCalcData.MotochoAfterDs.C_ZaiMotochoResult(1).Tsukisuu = tsukisuURow(0).Tsukisu
-                    reCalcData.MotochoAfterDs.C_ZaiMotochoResult(1).MotoYY = sengetsuYears
+                    reCalcData.MotochoAfterDs.C_ZaiMotochoResult(1).MotoYY = afterYears
                     reCalcData.MotochoAfterDs.C_ZaiMotochoResult(1).MotoMMDD = Strings.Right(Space(1) & (Month(reCalcData.MotochoAfterDs.C_ZaiMotochoResult(1).DenpyoDate)).ToString, 2) & "." & Strings.Right(Space(1) & (Day(reCalcData.MotochoAfterDs.C_ZaiMotochoResult(1).DenpyoDate)).ToString, 2)
                     reCalcData.MotochoAfterDs.C_ZaiMotochoResult(1).NFusenColorKbn = reCalcData.TanitsuAfterDs.C_ZaiTannitsuInfo(0).NFusenColorKbn
                     afterCount = 2
@@ -202,7 +202,7 @@ Partial Public Class ZaiGtMotochoLogic
             karibaraiSyouhizeiTsukisu = KessanTsuki
             karibaraiAfterSyouhizeiTsukisu = KessanTsuki
         Else
-            karibaraiSyouhizeiTsukisu = tougetsuKingaku
+            karibaraiSyouhizeiTsukisu = beforeTsukisuu
             karibaraiAfterSyouhizeiTsukisu = userTsukisuTemp
         End If
 
@@ -634,10 +634,10 @@ Partial Public Class ZaiGtMotochoLogic
         End If
 
         '変更前と後の転記月が異なる場合
-        If tougetsuKingaku <> userTsukisuTemp Then
+        If beforeTsukisuu <> userTsukisuTemp Then
             '変更前の行を削除
             Dim rowsDel() As DataRow = reCalcData.MotochoBeforeDs.C_ZaiMotochoResult.Select( _
-                String.Format("Syubetsu = 10 AND SerialNumber = {0}", zenzenzenSerialNumberT))
+                String.Format("Syubetsu = 10 AND SerialNumber = {0}", beforeSerialNumber))
             ' On a month change, the old detail row is removed before rebuilding. If its month has
             ' no detail or tax rows left, that month's other rows are removed as well.
             For Each r As DataRow In rowsDel
@@ -647,10 +647,10 @@ Partial Public Class ZaiGtMotochoLogic
 
             '変更前の月に明細行がなくなった場合、その月の行を削除
             Dim rows2() As DataRow = reCalcData.MotochoBeforeDs.C_ZaiMotochoResult.Select( _
-                String.Format("(Syubetsu = 10 OR Syubetsu = 11 OR Syubetsu = 12 OR Syubetsu = 15 OR Syubetsu = 16) AND Tsukisuu = {0}", tougetsuKingaku))
+                String.Format("(Syubetsu = 10 OR Syubetsu = 11 OR Syubetsu = 12 OR Syubetsu = 15 OR Syubetsu = 16) AND Tsukisuu = {0}", beforeTsukisuu))
             If 0 = rows2.Length Then
                 Dim rows3() As DataRow = reCalcData.MotochoBeforeDs.C_ZaiMotochoResult.Select( _
-                                   String.Format("Tsukisuu = {0}", tougetsuKingaku))
+                                   String.Format("Tsukisuu = {0}", beforeTsukisuu))
                 For Each s As DataRow In rows3
                     s.Delete()
                 Next
@@ -691,7 +691,7 @@ Partial Public Class ZaiGtMotochoLogic
                 rows4 = Nothing
 
             ElseIf tougetsuzandaka.C_ZaiMotochoResult.Count = 0 AndAlso _
-                userTsukisuTemp > tougetsuKingaku AndAlso _
+                userTsukisuTemp > beforeTsukisuu AndAlso _
                 userTsukisuTemp <> 0 Then
                 ' When there is no opening carry-forward and the entry moved to a later month, a
                 ' carry-forward is built from the after row with both amounts empty.
@@ -717,19 +717,19 @@ Partial Public Class ZaiGtMotochoLogic
             End If
 
             '前の月へ移動した場合、変更前の月に繰越行がなければ作成
-            If userTsukisuTemp < tougetsuKingaku AndAlso 0 <> userTsukisuTemp Then
+            If userTsukisuTemp < beforeTsukisuu AndAlso 0 <> userTsukisuTemp Then
                 ' After a move to an earlier month, the old month's remaining detail rows follow
                 ' the entry, so that month gets its own carry-forward if it lacks one. The new row
                 ' is dated at the start of the new period.
-                Dim rows6() As DataRow = reCalcData.MotochoBeforeDs.C_ZaiMotochoResult.Select(String.Format("Syubetsu = 1 AND Tsukisuu = {0}", tougetsuKingaku))
-                Dim rows7() As DataRow = reCalcData.MotochoBeforeDs.C_ZaiMotochoResult.Select(String.Format("Syubetsu = 10 AND Tsukisuu = {0}", tougetsuKingaku))
+                Dim rows6() As DataRow = reCalcData.MotochoBeforeDs.C_ZaiMotochoResult.Select(String.Format("Syubetsu = 1 AND Tsukisuu = {0}", beforeTsukisuu))
+                Dim rows7() As DataRow = reCalcData.MotochoBeforeDs.C_ZaiMotochoResult.Select(String.Format("Syubetsu = 10 AND Tsukisuu = {0}", beforeTsukisuu))
                 If 0 = rows6.Length AndAlso 0 <> rows7.Length Then
                     tougetsukarikingakuCopy.C_ZaiMotochoResult.ImportRow(reCalcData.MotochoAfterDs.C_ZaiMotochoResult(0))
                     MotoCopyRowSetDefault(tougetsukarikingakuCopy.C_ZaiMotochoResult(0))
                     tougetsukarikingakuCopy.C_ZaiMotochoResult(0).Syubetsu = 1
                     tougetsukarikingakuCopy.C_ZaiMotochoResult(0).DenpyoDate = newDtTemp
-                    tougetsukarikingakuCopy.C_ZaiMotochoResult(0).Tsukisuu = tougetsuKingaku
-                    tougetsukarikingakuCopy.C_ZaiMotochoResult(0).KessanKbn = If((tougetsuKingaku = KessanTsuki), "2", "0")
+                    tougetsukarikingakuCopy.C_ZaiMotochoResult(0).Tsukisuu = beforeTsukisuu
+                    tougetsukarikingakuCopy.C_ZaiMotochoResult(0).KessanKbn = If((beforeTsukisuu = KessanTsuki), "2", "0")
                     tougetsukarikingakuCopy.C_ZaiMotochoResult(0).Tekiyo = TekiyoZengetsuKurikoshi
                     tougetsukarikingakuCopy.C_ZaiMotochoResult(0).SetMotoKariKingakuNull()
                     tougetsukarikingakuCopy.C_ZaiMotochoResult(0).SetMotoKashiKingakuNull()
@@ -771,10 +771,10 @@ Partial Public Class ZaiGtMotochoLogic
         If userTsukisuTemp = 0 Then
             '変更後の転記月なし
             i = 0
-        ElseIf tougetsuKingaku = userTsukisuTemp Then
+        ElseIf beforeTsukisuu = userTsukisuTemp Then
             '変更後の転記月は変更前の月と同じ
             i = 1
-        ElseIf userTsukisuTemp < tougetsuKingaku Then
+        ElseIf userTsukisuTemp < beforeTsukisuu Then
             '変更後の転記月は変更前の月より前
             i = 2
         Else
@@ -790,14 +790,14 @@ Partial Public Class ZaiGtMotochoLogic
         For Each motoResultRowTemp As CZaiMotochoResultData.C_ZaiMotochoResultRow In reCalcData.MotochoBeforeDs.C_ZaiMotochoResult
 
             '変更後の行を挿入する位置かをチェック
-            If (tougetsuKingaku = userTsukisuTemp AndAlso motoResultRowTemp.SerialNumber = zenzenzenSerialNumberT) _
-                OrElse (tougetsuKingaku <> userTsukisuTemp AndAlso motoResultRowTemp.Tsukisuu = userTsukisuTemp AndAlso _
+            If (beforeTsukisuu = userTsukisuTemp AndAlso motoResultRowTemp.SerialNumber = beforeSerialNumber) _
+                OrElse (beforeTsukisuu <> userTsukisuTemp AndAlso motoResultRowTemp.Tsukisuu = userTsukisuTemp AndAlso _
                     (10 < motoResultRowTemp.Syubetsu OrElse _
                      (10 = motoResultRowTemp.Syubetsu AndAlso _
-                      ((zenzenzenDenpyoDateA = motoResultRowTemp.DenpyoDate AndAlso zenzenzenDenpyoNumberA = motoResultRowTemp.DenpyoNumber AndAlso _
-                        zenzenzenShiwakeBangouA < motoResultRowTemp.InputSortNumber) OrElse _
-                       (zenzenzenDenpyoDateA = motoResultRowTemp.DenpyoDate AndAlso zenzenzenDenpyoNumberA < motoResultRowTemp.DenpyoNumber) OrElse _
-                       zenzenzenDenpyoDateA < motoResultRowTemp.DenpyoDate)))) _
+                      ((afterDenpyoDate = motoResultRowTemp.DenpyoDate AndAlso afterDenpyoNumber = motoResultRowTemp.DenpyoNumber AndAlso _
+                        afterShiwakeBangou < motoResultRowTemp.InputSortNumber) OrElse _
+                       (afterDenpyoDate = motoResultRowTemp.DenpyoDate AndAlso afterDenpyoNumber < motoResultRowTemp.DenpyoNumber) OrElse _
+                       afterDenpyoDate < motoResultRowTemp.DenpyoDate)))) _
                 OrElse userTsukisuTemp < motoResultRowTemp.Tsukisuu Then
 
                 ' Reached at the insertion point. In the same month, the entry takes the place of
@@ -876,7 +876,7 @@ Partial Public Class ZaiGtMotochoLogic
 
             ' The old row of the edited entry is never copied. In the same month the after rows
             ' above replace it, and after a month change it was already deleted.
-            If motoResultRowTemp.SerialNumber <> zenzenzenSerialNumberT Then
+            If motoResultRowTemp.SerialNumber <> beforeSerialNumber Then
                 If k = 1 Then
                     ' Pending tax rows and a new monthly total are emitted at the first tax or
                     ' total row of the new month, or at the first row of a later month. They
@@ -933,7 +933,7 @@ Partial Public Class ZaiGtMotochoLogic
 
                 ' A carry-forward row built for the month the entry left is emitted at the first
                 ' row of that month. It carries the balance reached so far.
-                If flgShorikaikeiJiChanged AndAlso motoResultRowTemp.Tsukisuu = tougetsuKingaku Then
+                If flgShorikaikeiJiChanged AndAlso motoResultRowTemp.Tsukisuu = beforeTsukisuu Then
                     If (0 < tougetsuZandakaKingaku AndAlso tougetsuKubun.Equals("0")) OrElse _
                     (tougetsuZandakaKingaku < 0 AndAlso tougetsuKubun.Equals("1")) Then
                         tougetsukarikingakuCopy.C_ZaiMotochoResult(0).MotoKariKingaku = System.Math.Abs(tougetsuZandakaKingaku)
