@@ -137,10 +137,10 @@ Public Class ZaiGtNikiHikakuShisanhyoOutputCreateLogic
             Dim kensuu As Integer
             Dim IsZero As Boolean
             Dim meisaiExistFlg As Boolean
-            Dim kenchouhoseirikin As Decimal
-            Dim zen_kenchouhoseirikin As Decimal
-            Dim isagaku1 As Decimal
-            Dim zen_isagaku1 As Decimal
+            Dim koseihiShisan As Decimal
+            Dim zen_koseihiShisan As Decimal
+            Dim koseihiJunUriage As Decimal
+            Dim zen_koseihiJunUriage As Decimal
             Dim Kasen4 As Integer
             Dim gokeiKamokuLogic As ZaiFwGokeiKamokuLogic
             Dim kanjoKamokuLogic As ZaiFwKanjoKamokuLogic
@@ -401,10 +401,10 @@ Public Class ZaiGtNikiHikakuShisanhyoOutputCreateLogic
             ReDim BalanceCheckData(kensuu - 1)
             ReDim errKbn(kensuu - 1)
             IsZero = False
-            kenchouhoseirikin = 0
-            isagaku1 = 0
-            zen_kenchouhoseirikin = 0
-            zen_isagaku1 = 0
+            koseihiShisan = 0
+            koseihiJunUriage = 0
+            zen_koseihiShisan = 0
+            zen_koseihiJunUriage = 0
 
             ' ShoriChohyoOrderExData reads the unfiltered list from the chohyoOrderExData
             ' field, so the field may be replaced by the filtered list only after the call
@@ -448,11 +448,11 @@ Public Class ZaiGtNikiHikakuShisanhyoOutputCreateLogic
                 HeaderData(E).C_ZaiNikiHikakuShisanOutputHeader.AddC_ZaiNikiHikakuShisanOutputHeaderRow(nikiHikakuShisanHeaderRow)
 
                 '構成比の分母（当期：資産計、純売上）
-                kenchouhoseirikin = Me.Getkoseihi(NullReplace.NInt(naibuIDArray(2)), NullReplace.NInt(naibuIDArray(3)), tsukisu, 0, 1, zenkiranKingaku)
-                isagaku1 = Me.Getkoseihi(NullReplace.NInt(naibuIDArray(2)), NullReplace.NInt(naibuIDArray(3)), tsukisu, 1, 1, zenkiranKingaku)
+                koseihiShisan = Me.Getkoseihi(NullReplace.NInt(naibuIDArray(2)), NullReplace.NInt(naibuIDArray(3)), tsukisu, 0, 1, zenkiranKingaku)
+                koseihiJunUriage = Me.Getkoseihi(NullReplace.NInt(naibuIDArray(2)), NullReplace.NInt(naibuIDArray(3)), tsukisu, 1, 1, zenkiranKingaku)
                 '構成比の分母（前期：資産計、純売上）
-                zen_kenchouhoseirikin = Me.Getkoseihi(NullReplace.NInt(naibuIDArray(2)), NullReplace.NInt(naibuIDArray(3)), tsukisu, 0, 2, zenkiranKingaku)
-                zen_isagaku1 = Me.Getkoseihi(NullReplace.NInt(naibuIDArray(2)), NullReplace.NInt(naibuIDArray(3)), tsukisu, 1, 2, zenkiranKingaku)
+                zen_koseihiShisan = Me.Getkoseihi(NullReplace.NInt(naibuIDArray(2)), NullReplace.NInt(naibuIDArray(3)), tsukisu, 0, 2, zenkiranKingaku)
+                zen_koseihiJunUriage = Me.Getkoseihi(NullReplace.NInt(naibuIDArray(2)), NullReplace.NInt(naibuIDArray(3)), tsukisu, 1, 2, zenkiranKingaku)
 
                 '2.明細データセット行追加
                 For J As Integer = 0 To chohyoOrderExData.V_ZaiChohyoOrderEx.Count - 1
@@ -596,18 +596,18 @@ Public Class ZaiGtNikiHikakuShisanhyoOutputCreateLogic
                             ' reach this block and keep a ratio of 0.
                             If chohyoOrderExData.V_ZaiChohyoOrderEx(J).HyoKbn = 1 OrElse chohyoOrderExData.V_ZaiChohyoOrderEx(J).HyoKbn = 2 Then
                                 '構成比＝残高÷資産計×１００
-                                If kenchouhoseirikin <> 0 Then
+                                If koseihiShisan <> 0 Then
                                     ' Ratios use yen amounts, before the thousand-yen division
                                     ' and after the sign flips in MakeZandakaMeisaiData.
                                     ' Example: a Zandaka of 250,000 over an asset total of
                                     ' 1,000,000 gives 25. A zero current denominator sets both
                                     ' ratios to 0, even when the prior-period one is non-zero.
-                                    nikiHikakuShisanMeisaiRow.Hiritsu1 = (nikiHikakuShisanMeisaiRow.Zandaka / kenchouhoseirikin) * 100
+                                    nikiHikakuShisanMeisaiRow.Hiritsu1 = (nikiHikakuShisanMeisaiRow.Zandaka / koseihiShisan) * 100
 
-                                    If zen_kenchouhoseirikin = 0 Then
+                                    If zen_koseihiShisan = 0 Then
                                         nikiHikakuShisanMeisaiRow.Hiritsu2 = 0
                                     Else
-                                        nikiHikakuShisanMeisaiRow.Hiritsu2 = (nikiHikakuShisanMeisaiRow.ZennenDogetsuZandaka / zen_kenchouhoseirikin) * 100
+                                        nikiHikakuShisanMeisaiRow.Hiritsu2 = (nikiHikakuShisanMeisaiRow.ZennenDogetsuZandaka / zen_koseihiShisan) * 100
                                     End If
                                 Else
                                     nikiHikakuShisanMeisaiRow.Hiritsu1 = 0
@@ -615,12 +615,12 @@ Public Class ZaiGtNikiHikakuShisanhyoOutputCreateLogic
                                 End If
                             ElseIf (3 <= chohyoOrderExData.V_ZaiChohyoOrderEx(J).HyoKbn AndAlso chohyoOrderExData.V_ZaiChohyoOrderEx(J).HyoKbn <= 5) Then
                                 '構成比＝残高÷純売上×１００
-                                If isagaku1 <> 0 Then
-                                    nikiHikakuShisanMeisaiRow.Hiritsu1 = (nikiHikakuShisanMeisaiRow.Zandaka / isagaku1) * 100
-                                    If zen_isagaku1 = 0 Then
+                                If koseihiJunUriage <> 0 Then
+                                    nikiHikakuShisanMeisaiRow.Hiritsu1 = (nikiHikakuShisanMeisaiRow.Zandaka / koseihiJunUriage) * 100
+                                    If zen_koseihiJunUriage = 0 Then
                                         nikiHikakuShisanMeisaiRow.Hiritsu2 = 0
                                     Else
-                                        nikiHikakuShisanMeisaiRow.Hiritsu2 = (nikiHikakuShisanMeisaiRow.ZennenDogetsuZandaka / zen_isagaku1) * 100
+                                        nikiHikakuShisanMeisaiRow.Hiritsu2 = (nikiHikakuShisanMeisaiRow.ZennenDogetsuZandaka / zen_koseihiJunUriage) * 100
                                     End If
                                 Else
                                     nikiHikakuShisanMeisaiRow.Hiritsu1 = 0
@@ -916,20 +916,20 @@ Public Class ZaiGtNikiHikakuShisanhyoOutputCreateLogic
 
         '当期純損益の発生額
         If NullReplace.NInt(naibuIDArray(11)) <> -1 Then
-            Dim keyekoData() As CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow
+            Dim tokiJunsonekiRows() As CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow
 
             ' The amounts come only from the current-period total data. They cover the single
             ' month, or zaitsukisuFrom to zaitsukisuTo on a cumulative page. When both totals
             ' exist, their amounts are summed.
-            keyekoData = Me.gokeiKamokuZandakaData.C_ZaiGokeiKamokuZandaka.Select(String.Format("GokeiNaibuID = {0}", naibuIDArray(11)))
-            If 0 < keyekoData.Length Then
+            tokiJunsonekiRows = Me.gokeiKamokuZandakaData.C_ZaiGokeiKamokuZandaka.Select(String.Format("GokeiNaibuID = {0}", naibuIDArray(11)))
+            If 0 < tokiJunsonekiRows.Length Then
                 If zaioutputRuiseki.Equals(RuisekiKbnNashi) Then
-                    BalanceKaridata = NullReplace.NDec(keyekoData(0).Item(String.Format("KarikataHasseiGaku{0}{1}", tsukisu, kessan)))
-                    BalanceKashidata = NullReplace.NDec(keyekoData(0).Item(String.Format("KashikataHasseiGaku{0}{1}", tsukisu, kessan)))
+                    BalanceKaridata = NullReplace.NDec(tokiJunsonekiRows(0).Item(String.Format("KarikataHasseiGaku{0}{1}", tsukisu, kessan)))
+                    BalanceKashidata = NullReplace.NDec(tokiJunsonekiRows(0).Item(String.Format("KashikataHasseiGaku{0}{1}", tsukisu, kessan)))
                 ElseIf zaioutputRuiseki.Equals(RuisekiKbnRuiseki) Then
                     For tu As Integer = zaitsukisuFrom To zaitsukisuTo
-                        BalanceKaridata = BalanceKaridata + NullReplace.NDec(keyekoData(0).Item(String.Format("KarikataHasseiGaku{0}{1}", tu, kessan)))
-                        BalanceKashidata = BalanceKashidata + NullReplace.NDec(keyekoData(0).Item(String.Format("KashikataHasseiGaku{0}{1}", tu, kessan)))
+                        BalanceKaridata = BalanceKaridata + NullReplace.NDec(tokiJunsonekiRows(0).Item(String.Format("KarikataHasseiGaku{0}{1}", tu, kessan)))
+                        BalanceKashidata = BalanceKashidata + NullReplace.NDec(tokiJunsonekiRows(0).Item(String.Format("KashikataHasseiGaku{0}{1}", tu, kessan)))
                     Next
                 End If
             End If
@@ -937,17 +937,17 @@ Public Class ZaiGtNikiHikakuShisanhyoOutputCreateLogic
 
         '所得金額（損益計算書）の発生額
         If NullReplace.NInt(naibuIDArray(12)) <> -1 Then
-            Dim gensokeiValue() As CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow
+            Dim shotokuKingakuRows() As CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow
 
-            gensokeiValue = Me.gokeiKamokuZandakaData.C_ZaiGokeiKamokuZandaka.Select(String.Format("GokeiNaibuID = {0}", naibuIDArray(12)))
-            If 0 < gensokeiValue.Length Then
+            shotokuKingakuRows = Me.gokeiKamokuZandakaData.C_ZaiGokeiKamokuZandaka.Select(String.Format("GokeiNaibuID = {0}", naibuIDArray(12)))
+            If 0 < shotokuKingakuRows.Length Then
                 If zaioutputRuiseki.Equals(RuisekiKbnNashi) Then
-                    BalanceKaridata = BalanceKaridata + NullReplace.NDec(gensokeiValue(0).Item(String.Format("KarikataHasseiGaku{0}{1}", tsukisu, kessan)))
-                    BalanceKashidata = BalanceKashidata + NullReplace.NDec(gensokeiValue(0).Item(String.Format("KashikataHasseiGaku{0}{1}", tsukisu, kessan)))
+                    BalanceKaridata = BalanceKaridata + NullReplace.NDec(shotokuKingakuRows(0).Item(String.Format("KarikataHasseiGaku{0}{1}", tsukisu, kessan)))
+                    BalanceKashidata = BalanceKashidata + NullReplace.NDec(shotokuKingakuRows(0).Item(String.Format("KashikataHasseiGaku{0}{1}", tsukisu, kessan)))
                 ElseIf zaioutputRuiseki.Equals(RuisekiKbnRuiseki) Then
                     For tu As Integer = zaitsukisuFrom To zaitsukisuTo
-                        BalanceKaridata = BalanceKaridata + NullReplace.NDec(gensokeiValue(0).Item(String.Format("KarikataHasseiGaku{0}{1}", tu, kessan)))
-                        BalanceKashidata = BalanceKashidata + NullReplace.NDec(gensokeiValue(0).Item(String.Format("KashikataHasseiGaku{0}{1}", tu, kessan)))
+                        BalanceKaridata = BalanceKaridata + NullReplace.NDec(shotokuKingakuRows(0).Item(String.Format("KarikataHasseiGaku{0}{1}", tu, kessan)))
+                        BalanceKashidata = BalanceKashidata + NullReplace.NDec(shotokuKingakuRows(0).Item(String.Format("KashikataHasseiGaku{0}{1}", tu, kessan)))
                     Next
                 End If
             End If
