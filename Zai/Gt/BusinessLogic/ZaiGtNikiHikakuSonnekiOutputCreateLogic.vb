@@ -396,10 +396,10 @@ Public Class ZaiGtNikiHikakuSonnekiOutputCreateLogic
             Next
 
             Dim result As New ZaiGtNikiHikakuSonnekiOutputResultData()
-            For kameiCount As Integer = 0 To meisaiData.Length - 1
+            For rowIndex As Integer = 0 To meisaiData.Length - 1
                 ' OutputDataFlg is set only when at least one month produced a detail line;
                 ' otherwise it keeps its default.
-                If 0 < meisaiData(kameiCount).C_ZaiNikiHikakuSonnekiMeisai.Count Then
+                If 0 < meisaiData(rowIndex).C_ZaiNikiHikakuSonnekiMeisai.Count Then
                     ' 1件でも出力する科目がある場合
                     result.OutputDataFlg = True
                     Exit For
