@@ -369,25 +369,25 @@ Public Class ZaiGtNikiHikakuTaishakuOutputCreateLogic
         zenkiShisanGokeiRow = Nothing
 
         Dim kamokuZandakaRow As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow '科目別残高行
-        Dim proSettingDataRow As VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow 'Du用行データ
+        Dim nextSettingDataRow As VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow 'Du用行データ
         Dim settingDataRow As VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow = Nothing '集計中の行データ
 
         ' The loop runs one step past the last order row so that the group still being
-        ' collected is written out on the final pass, when proSettingDataRow is Nothing.
+        ' collected is written out on the final pass, when nextSettingDataRow is Nothing.
         For i As Integer = 0 To Me.selectVChohyoOrderEx.Length
 
             '次の行をセットしておく為のシフト
             If i <= Me.selectVChohyoOrderEx.Length - 1 Then
-                proSettingDataRow = Me.selectVChohyoOrderEx(i)
+                nextSettingDataRow = Me.selectVChohyoOrderEx(i)
             Else
-                proSettingDataRow = Nothing
+                nextSettingDataRow = Nothing
             End If
 
             If settingDataRow Is Nothing Then
-                settingDataRow = proSettingDataRow
-            ElseIf proSettingDataRow Is Nothing OrElse _
-                    settingDataRow.HyoKbn <> proSettingDataRow.HyoKbn OrElse _
-                    settingDataRow.GyoRenban <> proSettingDataRow.GyoRenban Then
+                settingDataRow = nextSettingDataRow
+            ElseIf nextSettingDataRow Is Nothing OrElse _
+                    settingDataRow.HyoKbn <> nextSettingDataRow.HyoKbn OrElse _
+                    settingDataRow.GyoRenban <> nextSettingDataRow.GyoRenban Then
 
 
                 Dim kishuZanKingakuMinus As Decimal
@@ -628,7 +628,7 @@ Public Class ZaiGtNikiHikakuTaishakuOutputCreateLogic
 
                 ' The look-ahead row becomes the head of the next group. On the final pass
                 ' this is Nothing, which ends the collection.
-                settingDataRow = proSettingDataRow
+                settingDataRow = nextSettingDataRow
             End If
 
             '帳票出力(Du)テーブルの科目がnullでなければそのデータの科目行、計算行かを確認し内部で使用するテーブルにデータを入れる
@@ -636,19 +636,19 @@ Public Class ZaiGtNikiHikakuTaishakuOutputCreateLogic
 
                 ' Accounts are looked up by InyoKamokuNaibuID in both periods. Index 0 throws
                 ' if either period lacks the row.
-                If proSettingDataRow.GyoKbn.Equals("0") Then '科目行の場合
+                If nextSettingDataRow.GyoKbn.Equals("0") Then '科目行の場合
 
                     '科目残高テーブル検索用文字列の取得
-                    Dim selectbafctCodeKamoku As String = String.Format("KamokuNaibuID = {0}", proSettingDataRow.InyoKamokuNaibuID)
+                    Dim kamokuZandakaFilter As String = String.Format("KamokuNaibuID = {0}", nextSettingDataRow.InyoKamokuNaibuID)
 
                     '該当レコードを検索
                     kamokuZandakaRow = CType( _
-                            tokiKamokuZandakaClone.C_ZaiKamokuZandaka.Select(selectbafctCodeKamoku)(0), _
+                            tokiKamokuZandakaClone.C_ZaiKamokuZandaka.Select(kamokuZandakaFilter)(0), _
                                         CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow)
 
                     Dim ZenNendoKingaku As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
                     ZenNendoKingaku = CType( _
-                            zenkiKamokuZandakaClone.C_ZaiKamokuZandaka.Select(selectbafctCodeKamoku)(0), _
+                            zenkiKamokuZandakaClone.C_ZaiKamokuZandaka.Select(kamokuZandakaFilter)(0), _
                                 CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow)
 
                     '残高がすべて0円の科目は出力対象外
@@ -657,14 +657,14 @@ Public Class ZaiGtNikiHikakuTaishakuOutputCreateLogic
                         If NDec(kamokuZandakaRow.Item(tsukiZandakaCommand)) = 0 AndAlso _
                            NDec(ZenNendoKingaku.Item(tsukiZandakaCommand)) = 0 Then
                             '行の先頭の科目であれば行データをクリアする
-                            If settingDataRow Is proSettingDataRow Then
+                            If settingDataRow Is nextSettingDataRow Then
                                 settingDataRow = Nothing
                             End If
                             Continue For
                         End If
                     End If
 
-                    If proSettingDataRow.KamokuTotalSeifuKbn.Equals("M") Then
+                    If nextSettingDataRow.KamokuTotalSeifuKbn.Equals("M") Then
                         ' The sign flips write into this call's Copy of the cached data sets,
                         ' so they never reach the member data used for the next month.
                         kamokuZandakaRow.KishuZandaka = -kamokuZandakaRow.KishuZandaka
@@ -685,9 +685,9 @@ Public Class ZaiGtNikiHikakuTaishakuOutputCreateLogic
                     tokiKamokuZandakaWork.C_ZaiKamokuZandaka.ImportRow(kamokuZandakaRow)
                     zenkiKamokuZandakaWork.C_ZaiKamokuZandaka.ImportRow(ZenNendoKingaku)
 
-                ElseIf proSettingDataRow.GyoKbn.Equals("2") Then '合計行の場合
+                ElseIf nextSettingDataRow.GyoKbn.Equals("2") Then '合計行の場合
 
-                    Dim selectGokeiKamoku As String = String.Format("GokeiNaibuID = {0}", proSettingDataRow.InyoKamokuNaibuID)
+                    Dim selectGokeiKamoku As String = String.Format("GokeiNaibuID = {0}", nextSettingDataRow.InyoKamokuNaibuID)
 
                     '合計科目別行データの追加
                     Dim gokeiKamokuZandakaRow As CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow
