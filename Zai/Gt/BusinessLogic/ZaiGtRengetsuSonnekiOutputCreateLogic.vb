@@ -396,9 +396,9 @@ Public Class ZaiGtRengetsuSonnekiOutputCreateLogic
         Next
 
         '表区分、行連番、行区分、科目コード順に並べ替える
-        Dim buntaiMeisaiDs(retakeMeisaiKariHasseiMeisaiDs.Length - 1) As Fw2.Data.CZaiRengetsuSonnekiOutputMeisaiData
-        For i As Integer = 0 To buntaiMeisaiDs.Length - 1
-            buntaiMeisaiDs(i) = New Fw2.Data.CZaiRengetsuSonnekiOutputMeisaiData
+        Dim sortedMeisaiDs(retakeMeisaiKariHasseiMeisaiDs.Length - 1) As Fw2.Data.CZaiRengetsuSonnekiOutputMeisaiData
+        For i As Integer = 0 To sortedMeisaiDs.Length - 1
+            sortedMeisaiDs(i) = New Fw2.Data.CZaiRengetsuSonnekiOutputMeisaiData
         Next
         For i As Integer = 0 To retakeMeisaiKariHasseiMeisaiDs.Length - 1
             Dim sortedRows() As Fw2.Data.CZaiRengetsuSonnekiOutputMeisaiData.C_ZaiRengetsuSonnekiOutputMeisaiRow
@@ -408,36 +408,36 @@ Public Class ZaiGtRengetsuSonnekiOutputCreateLogic
             sortedRows = DirectCast(retakeMeisaiKariHasseiMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai.Select("", "HyoKbn ASC, GyoRenban ASC, GyoKbn ASC, KamokuCode ASC"), Fw2.Data.CZaiRengetsuSonnekiOutputMeisaiData.C_ZaiRengetsuSonnekiOutputMeisaiRow())
             For sortedRowsCount As Integer = 0 To sortedRows.Length - 1
                 Dim newKariMeisaiRow As Fw2.Data.CZaiRengetsuSonnekiOutputMeisaiData.C_ZaiRengetsuSonnekiOutputMeisaiRow
-                newKariMeisaiRow = buntaiMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai.NewC_ZaiRengetsuSonnekiOutputMeisaiRow()
+                newKariMeisaiRow = sortedMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai.NewC_ZaiRengetsuSonnekiOutputMeisaiRow()
                 newKariMeisaiRow.ItemArray = sortedRows(sortedRowsCount).ItemArray
-                buntaiMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai.AddC_ZaiRengetsuSonnekiOutputMeisaiRow(newKariMeisaiRow)
+                sortedMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai.AddC_ZaiRengetsuSonnekiOutputMeisaiRow(newKariMeisaiRow)
             Next
         Next
 
         '出力しない表区分の行を削除する
-        For i As Integer = 0 To buntaiMeisaiDs.Length - 1
+        For i As Integer = 0 To sortedMeisaiDs.Length - 1
             ' SonnekiKeisanshoKbn 1 drops HyoKbn 3 rows. HyoKbn 4 is dropped only when
             ' HanbaiIppankanrihiKbn is also 1, so HanbaiIppankanrihiKbn alone removes nothing.
             ' SeizoGenkaKbn 1 drops HyoKbn 5 rows.
             If rengetsuSonnekiInputData.SonnekiKeisanshoKbn = 1 Then
                 Dim kyoRows() As Fw2.Data.CZaiRengetsuSonnekiOutputMeisaiData.C_ZaiRengetsuSonnekiOutputMeisaiRow
-                kyoRows = DirectCast(buntaiMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai.Select("HyoKbn = 3"), Fw2.Data.CZaiRengetsuSonnekiOutputMeisaiData.C_ZaiRengetsuSonnekiOutputMeisaiRow())
+                kyoRows = DirectCast(sortedMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai.Select("HyoKbn = 3"), Fw2.Data.CZaiRengetsuSonnekiOutputMeisaiData.C_ZaiRengetsuSonnekiOutputMeisaiRow())
                 For ColumnCount As Integer = 0 To kyoRows.Length - 1
-                    buntaiMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai.RemoveC_ZaiRengetsuSonnekiOutputMeisaiRow(kyoRows(ColumnCount))
+                    sortedMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai.RemoveC_ZaiRengetsuSonnekiOutputMeisaiRow(kyoRows(ColumnCount))
                 Next
             End If
             If rengetsuSonnekiInputData.SonnekiKeisanshoKbn = 1 AndAlso rengetsuSonnekiInputData.HanbaiIppankanrihiKbn = 1 Then
                 Dim kyoRows() As Fw2.Data.CZaiRengetsuSonnekiOutputMeisaiData.C_ZaiRengetsuSonnekiOutputMeisaiRow
-                kyoRows = DirectCast(buntaiMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai.Select("HyoKbn = 4"), Fw2.Data.CZaiRengetsuSonnekiOutputMeisaiData.C_ZaiRengetsuSonnekiOutputMeisaiRow())
+                kyoRows = DirectCast(sortedMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai.Select("HyoKbn = 4"), Fw2.Data.CZaiRengetsuSonnekiOutputMeisaiData.C_ZaiRengetsuSonnekiOutputMeisaiRow())
                 For ColumnCount As Integer = 0 To kyoRows.Length - 1
-                    buntaiMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai.RemoveC_ZaiRengetsuSonnekiOutputMeisaiRow(kyoRows(ColumnCount))
+                    sortedMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai.RemoveC_ZaiRengetsuSonnekiOutputMeisaiRow(kyoRows(ColumnCount))
                 Next
             End If
             If rengetsuSonnekiInputData.SeizoGenkaKbn = 1 Then
                 Dim kyoRows() As Fw2.Data.CZaiRengetsuSonnekiOutputMeisaiData.C_ZaiRengetsuSonnekiOutputMeisaiRow
-                kyoRows = DirectCast(buntaiMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai.Select("HyoKbn = 5"), Fw2.Data.CZaiRengetsuSonnekiOutputMeisaiData.C_ZaiRengetsuSonnekiOutputMeisaiRow())
+                kyoRows = DirectCast(sortedMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai.Select("HyoKbn = 5"), Fw2.Data.CZaiRengetsuSonnekiOutputMeisaiData.C_ZaiRengetsuSonnekiOutputMeisaiRow())
                 For ColumnCount As Integer = 0 To kyoRows.Length - 1
-                    buntaiMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai.RemoveC_ZaiRengetsuSonnekiOutputMeisaiRow(kyoRows(ColumnCount))
+                    sortedMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai.RemoveC_ZaiRengetsuSonnekiOutputMeisaiRow(kyoRows(ColumnCount))
                 Next
             End If
         Next
@@ -447,26 +447,26 @@ Public Class ZaiGtRengetsuSonnekiOutputCreateLogic
         Dim beforeOutPutKbn As Integer = 0 '出力区分
         Dim nowOutPutKbn As Integer = 0 '加線区分
         Dim nowKasenKbn As Integer = 0 '次行の加線区分
-        For i As Integer = 0 To buntaiMeisaiDs.Length - 1
+        For i As Integer = 0 To sortedMeisaiDs.Length - 1
             '合計行の加線区分を次行に合わせる
-            If buntaiMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai.Count > 1 Then
+            If sortedMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai.Count > 1 Then
                 ' A plain subtotal row (OutputKbn 2) takes the next row's KasenKbn when that
                 ' value is larger; for example, 1 followed by 3 becomes 3. It is never
                 ' lowered. The last row has no next row and is left as is. This runs after
                 ' sorting and table removal, so the next row is the next printed one.
-                For OutputMeisaiCount As Integer = 0 To buntaiMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai.Count - 2
-                    beforeOutPutKbn = buntaiMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(OutputMeisaiCount).OutputKbn
-                    nowOutPutKbn = buntaiMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(OutputMeisaiCount).KasenKbn
-                    nowKasenKbn = buntaiMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(OutputMeisaiCount + 1).KasenKbn
+                For OutputMeisaiCount As Integer = 0 To sortedMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai.Count - 2
+                    beforeOutPutKbn = sortedMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(OutputMeisaiCount).OutputKbn
+                    nowOutPutKbn = sortedMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(OutputMeisaiCount).KasenKbn
+                    nowKasenKbn = sortedMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(OutputMeisaiCount + 1).KasenKbn
                     If beforeOutPutKbn = 2 AndAlso nowOutPutKbn < nowKasenKbn Then
-                        buntaiMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(OutputMeisaiCount).KasenKbn = nowKasenKbn
+                        sortedMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(OutputMeisaiCount).KasenKbn = nowKasenKbn
                     End If
                 Next
             End If
         Next
 
         '明細データ設定
-        resultData.RengetsuSonnekiOutputMeisaiDs = buntaiMeisaiDs
+        resultData.RengetsuSonnekiOutputMeisaiDs = sortedMeisaiDs
 
         '書式情報設定
         resultData.OutputStyle = outputStyleDacData
@@ -501,60 +501,60 @@ Public Class ZaiGtRengetsuSonnekiOutputCreateLogic
                 ' touched, because they were computed from the unscaled amounts. Null columns
                 ' stay null.
                 For i As Integer = 0 To resultData.RengetsuSonnekiOutputMeisaiDs.Length - 1
-                    For intRohync As Integer = 0 To resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai.Count - 1
-                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).IsZenzenkiHeikinNull() Then
-                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).ZenzenkiHeikin = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).ZenzenkiHeikin / 1000, 0)
+                    For intRowCnt As Integer = 0 To resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai.Count - 1
+                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).IsZenzenkiHeikinNull() Then
+                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).ZenzenkiHeikin = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).ZenzenkiHeikin / 1000, 0)
                         End If
-                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).IsZenkiHeikinNull() Then
-                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).ZenkiHeikin = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).ZenkiHeikin / 1000, 0)
+                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).IsZenkiHeikinNull() Then
+                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).ZenkiHeikin = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).ZenkiHeikin / 1000, 0)
                         End If
-                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).IsTokiHeikinNull() Then
-                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).TokiHeikin = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).TokiHeikin / 1000, 0)
+                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).IsTokiHeikinNull() Then
+                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).TokiHeikin = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).TokiHeikin / 1000, 0)
                         End If
-                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).IsKingaku1Null() Then
-                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Kingaku1 = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Kingaku1 / 1000, 0)
+                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).IsKingaku1Null() Then
+                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Kingaku1 = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Kingaku1 / 1000, 0)
                         End If
-                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).IsKingaku2Null() Then
-                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Kingaku2 = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Kingaku2 / 1000, 0)
+                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).IsKingaku2Null() Then
+                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Kingaku2 = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Kingaku2 / 1000, 0)
                         End If
-                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).IsKingaku3Null() Then
-                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Kingaku3 = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Kingaku3 / 1000, 0)
+                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).IsKingaku3Null() Then
+                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Kingaku3 = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Kingaku3 / 1000, 0)
                         End If
-                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).IsKingaku4Null() Then
-                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Kingaku4 = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Kingaku4 / 1000, 0)
+                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).IsKingaku4Null() Then
+                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Kingaku4 = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Kingaku4 / 1000, 0)
                         End If
-                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).IsKingaku5Null() Then
-                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Kingaku5 = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Kingaku5 / 1000, 0)
+                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).IsKingaku5Null() Then
+                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Kingaku5 = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Kingaku5 / 1000, 0)
                         End If
-                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).IsKingaku6Null() Then
-                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Kingaku6 = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Kingaku6 / 1000, 0)
+                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).IsKingaku6Null() Then
+                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Kingaku6 = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Kingaku6 / 1000, 0)
                         End If
-                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).IsKingaku7Null() Then
-                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Kingaku7 = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Kingaku7 / 1000, 0)
+                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).IsKingaku7Null() Then
+                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Kingaku7 = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Kingaku7 / 1000, 0)
                         End If
-                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).IsKingaku8Null() Then
-                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Kingaku8 = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Kingaku8 / 1000, 0)
+                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).IsKingaku8Null() Then
+                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Kingaku8 = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Kingaku8 / 1000, 0)
                         End If
-                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).IsKingaku9Null() Then
-                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Kingaku9 = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Kingaku9 / 1000, 0)
+                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).IsKingaku9Null() Then
+                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Kingaku9 = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Kingaku9 / 1000, 0)
                         End If
-                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).IsKingaku10Null() Then
-                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Kingaku10 = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Kingaku10 / 1000, 0)
+                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).IsKingaku10Null() Then
+                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Kingaku10 = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Kingaku10 / 1000, 0)
                         End If
-                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).IsKingaku11Null() Then
-                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Kingaku11 = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Kingaku11 / 1000, 0)
+                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).IsKingaku11Null() Then
+                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Kingaku11 = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Kingaku11 / 1000, 0)
                         End If
-                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).IsKingaku12Null() Then
-                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Kingaku12 = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Kingaku12 / 1000, 0)
+                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).IsKingaku12Null() Then
+                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Kingaku12 = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Kingaku12 / 1000, 0)
                         End If
-                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).IsKingaku13Null() Then
-                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Kingaku13 = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Kingaku13 / 1000, 0)
+                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).IsKingaku13Null() Then
+                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Kingaku13 = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Kingaku13 / 1000, 0)
                         End If
-                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).IsRuikeiNull() Then
-                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Ruikei = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).Ruikei / 1000, 0)
+                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).IsRuikeiNull() Then
+                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Ruikei = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).Ruikei / 1000, 0)
                         End If
-                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).IsZennenRuikeiNull() Then
-                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).ZennenRuikei = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRohync).ZennenRuikei / 1000, 0)
+                        If Not resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).IsZennenRuikeiNull() Then
+                            resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).ZennenRuikei = Math.RoundDown(resultData.RengetsuSonnekiOutputMeisaiDs(i).C_ZaiRengetsuSonnekiOutputMeisai(intRowCnt).ZennenRuikei / 1000, 0)
                         End If
                     Next
                 Next
@@ -708,7 +708,7 @@ Public Class ZaiGtRengetsuSonnekiOutputCreateLogic
         ' subtotals also get a prior-year row and a comparison row. Inventory accounts get
         ' debit and credit recalc rows in the member arrays.
         Dim chohyoOrderExRows() As Fw.Data.VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow
-        Dim meisaiKoumuKoumokuName As String
+        Dim hyoKbnWhere As String
         Dim gokeiKamokuDataRows1() As Fw2.Data.CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow
         Dim gokeiKamokuDataRows2() As Fw2.Data.CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow
         Dim gokeiKamokuDataRows3() As Fw2.Data.CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow
@@ -848,13 +848,13 @@ Public Class ZaiGtRengetsuSonnekiOutputCreateLogic
             For i As Integer = 1 To 2
 
                 If i = 1 Then
-                    meisaiKoumuKoumokuName = "(HyoKbn = 3 OR HyoKbn = 4)"
+                    hyoKbnWhere = "(HyoKbn = 3 OR HyoKbn = 4)"
                 Else
-                    meisaiKoumuKoumokuName = "HyoKbn = 5"
+                    hyoKbnWhere = "HyoKbn = 5"
                 End If
                 ' Tables 3 and 4 are processed together in GyoRenban order, and table 5 is
                 ' processed separately.
-                chohyoOrderExRows = DirectCast(chohyoOrderExData.V_ZaiChohyoOrderEx.Select(meisaiKoumuKoumokuName, "GyoRenban ASC"), Fw.Data.VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow())
+                chohyoOrderExRows = DirectCast(chohyoOrderExData.V_ZaiChohyoOrderEx.Select(hyoKbnWhere, "GyoRenban ASC"), Fw.Data.VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow())
 
                 For chohyoOrderExRowsCount As Integer = 0 To chohyoOrderExRows.Length - 1
                     Dim meisaiRow As Fw2.Data.CZaiRengetsuSonnekiOutputMeisaiData.C_ZaiRengetsuSonnekiOutputMeisaiRow = rengetsuSonnekiOutputMeisaiData(ColumnCount).C_ZaiRengetsuSonnekiOutputMeisai.NewC_ZaiRengetsuSonnekiOutputMeisaiRow()
@@ -900,7 +900,7 @@ Public Class ZaiGtRengetsuSonnekiOutputCreateLogic
                     ' sorted by GyoRenban, which keeps each group contiguous. After the line
                     ' is built, the loop counter advances by the group size minus one so the
                     ' other members are not processed again.
-                    gokeiKamokuDataRows = DirectCast(chohyoOrderExData.V_ZaiChohyoOrderEx.Select(meisaiKoumuKoumokuName & " AND GyoRenban = " & chohyoOrderExRows(chohyoOrderExRowsCount).GyoRenban.ToString, "GyoRenban ASC"), Fw.Data.VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow())
+                    gokeiKamokuDataRows = DirectCast(chohyoOrderExData.V_ZaiChohyoOrderEx.Select(hyoKbnWhere & " AND GyoRenban = " & chohyoOrderExRows(chohyoOrderExRowsCount).GyoRenban.ToString, "GyoRenban ASC"), Fw.Data.VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow())
 
                     ' The line sign comes from the group's first row: SeifuKbn "M" gives -1.
                     ' It is applied on top of the per-account signs, so an account with
@@ -1308,7 +1308,7 @@ Public Class ZaiGtRengetsuSonnekiOutputCreateLogic
                             zenzenkiGokeiZandaka13KessanNashi += gokeiKamokuDataRows3(gokeiKamokuDataRows3Count).Zandaka13KessanNashi
                         Next
 
-                        Dim tokutenKamokuCheck As Boolean = False
+                        Dim zenkitaihiKamokuCheck As Boolean = False
 
                         '合計科目が前期対比を出力する科目か
                         If Not gokeiKamokuDataRow Is Nothing Then
@@ -1317,7 +1317,7 @@ Public Class ZaiGtRengetsuSonnekiOutputCreateLogic
                             ' row is checked.
                             For i1 As Integer = 0 To gokeiKamokuDataRow.Length - 1
                                 If gokeiKamokuDataRows(0).InyoKamokuNaibuID = gokeiKamokuDataRow(i1).GokeiNaibuID Then
-                                    tokutenKamokuCheck = True
+                                    zenkitaihiKamokuCheck = True
                                     Exit For
                                 End If
                             Next
@@ -1331,7 +1331,7 @@ Public Class ZaiGtRengetsuSonnekiOutputCreateLogic
                             meisaiRow.GyoKbn = CInt(gokeiKamokuDataRows(0).GyoKbn)
                         End If
 
-                        If tokutenKamokuCheck Then
+                        If zenkitaihiKamokuCheck Then
                             meisaiRow.OutputKbn = 3
                         Else
                             meisaiRow.OutputKbn = 2
@@ -1497,7 +1497,7 @@ Public Class ZaiGtRengetsuSonnekiOutputCreateLogic
                         ' the name fields, nulls the averages and overwrites the amounts and
                         ' running total with prior-period values. Unlike the main row, a zero
                         ' denominator sets Koseihi to 0 here.
-                        If tokutenKamokuCheck Then
+                        If zenkitaihiKamokuCheck Then
                             '前年行
                             Dim meisaiRowZennenKoseihi As Fw2.Data.CZaiRengetsuSonnekiOutputMeisaiData.C_ZaiRengetsuSonnekiOutputMeisaiRow = rengetsuSonnekiOutputMeisaiData(ColumnCount).C_ZaiRengetsuSonnekiOutputMeisai.NewC_ZaiRengetsuSonnekiOutputMeisaiRow()
 
@@ -1956,20 +1956,20 @@ Public Class ZaiGtRengetsuSonnekiOutputCreateLogic
         Dim chohyoOrderExRows() As Fw.Data.VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow
         Dim chohyoOrderExRow As Fw.Data.VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow
         Dim wkChohyoOrderExData As New Fw.Data.VZaiChohyoOrderExData
-        Dim Syorituiki As String
+        Dim hyoKbnWhere As String
         Dim syorikey As Integer = 1
         ' syorikey runs 1, 2 and 3, then jumps to 5. Tables 3 and 4 are taken together sorted
         ' by GyoRenban, so their rows interleave by line number. Rows with any other HyoKbn
         ' are dropped.
         Do
             If syorikey = 3 Then
-                Syorituiki = "HyoKbn = 3 OR HyoKbn = 4"
+                hyoKbnWhere = "HyoKbn = 3 OR HyoKbn = 4"
                 syorikey += 1
             Else
-                Syorituiki = "HyoKbn = " & syorikey
+                hyoKbnWhere = "HyoKbn = " & syorikey
             End If
 
-            chohyoOrderExRows = DirectCast(chohyoOrderExData.V_ZaiChohyoOrderEx.Select(Syorituiki, "GyoRenban ASC"), Fw.Data.VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow())
+            chohyoOrderExRows = DirectCast(chohyoOrderExData.V_ZaiChohyoOrderEx.Select(hyoKbnWhere, "GyoRenban ASC"), Fw.Data.VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow())
             For i As Integer = 0 To chohyoOrderExRows.Length - 1
                 chohyoOrderExRow = wkChohyoOrderExData.V_ZaiChohyoOrderEx.NewV_ZaiChohyoOrderExRow()
                 chohyoOrderExRow = Me.CopychohyoOrderExRow(chohyoOrderExRow, chohyoOrderExRows(i))
@@ -2070,14 +2070,14 @@ Public Class ZaiGtRengetsuSonnekiOutputCreateLogic
         ' Filters the balance rows of one period and returns copies in a new dataset; the
         ' source data is not changed.
         Dim selectedZandaka As New Fw2.Data.CZaiKamokuZandakaData
-        Dim sagacjouken As String = String.Empty                                            '列名の接尾辞
+        Dim kessanShiwakeName As String = String.Empty                                            '列名の接尾辞
         Dim hasseigakuck As Boolean = False
 
         '決算なし対応
         If inputData.KessanShiwake = 0 Then
             ' Every column read below gets this suffix, so KessanShiwake 0 reads columns such
             ' as HasseiGaku3KessanNashi.
-            sagacjouken = "KessanNashi"
+            kessanShiwakeName = "KessanNashi"
         End If
 
         Dim zandakaRows() As Fw2.Data.CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow = DirectCast(zandakaData.C_ZaiKamokuZandaka.Select(filter), Fw2.Data.CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow())
@@ -2088,16 +2088,16 @@ Public Class ZaiGtRengetsuSonnekiOutputCreateLogic
             If kiKbn = 1 Then
                 hasseigakuck = False
                 For intCount As Integer = 1 To tsukisu
-                    If Not NullReplace.NDec(zandakaRow(String.Format("HasseiGaku{0}{1}", intCount, sagacjouken))) = 0 _
-                    OrElse Not NullReplace.NDec(zandakaRow(String.Format("Zandaka{0}{1}", intCount, sagacjouken))) = 0 Then
+                    If Not NullReplace.NDec(zandakaRow(String.Format("HasseiGaku{0}{1}", intCount, kessanShiwakeName))) = 0 _
+                    OrElse Not NullReplace.NDec(zandakaRow(String.Format("Zandaka{0}{1}", intCount, kessanShiwakeName))) = 0 Then
                         hasseigakuck = True
                         Exit For
                     End If
                 Next
             End If
 
-            Dim zandakaShiteiTsuki As Decimal = NullReplace.NDec(zandakaRow(String.Format("Zandaka{0}{1}", tsukisu, sagacjouken)))
-            Dim zandaka13 As Decimal = NullReplace.NDec(zandakaRow(String.Format("Zandaka13{0}", sagacjouken)))
+            Dim zandakaShiteiTsuki As Decimal = NullReplace.NDec(zandakaRow(String.Format("Zandaka{0}{1}", tsukisu, kessanShiwakeName)))
+            Dim zandaka13 As Decimal = NullReplace.NDec(zandakaRow(String.Format("Zandaka13{0}", kessanShiwakeName)))
 
             If Not hasseigakuck Then
                 ' Without current activity, a row still passes in any of these cases:
