@@ -962,14 +962,14 @@ Public Class ZaiGtRengetsuTaishakuOutputCreateLogic
                             ' this account. That row need not be rows(j) or belong to the same
                             ' line.
                             findCondition.Append(" InyoKamokuNaibuID = " & CStr(zandakaDatas(0).KamokuNaibuID))
-                            Dim DentaHyojiMei As VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow() = _
+                            Dim kamokuOrderRows As VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow() = _
                                 CType(vZaiChohyoOrderExData.V_ZaiChohyoOrderEx.Select(findCondition.ToString), _
                                       VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow())
 
-                            If DentaHyojiMei.Length > 0 Then
+                            If kamokuOrderRows.Length > 0 Then
                                 ' NameKakkoKbn "1" to "3" choose a bracket pair. Any other
                                 ' value leaves both bracket columns unset.
-                                Select Case DentaHyojiMei(0).NameKakkoKbn
+                                Select Case kamokuOrderRows(0).NameKakkoKbn
                                     Case "1"
                                         resultRow.KamokuNameLeftKakko = "【"
                                         resultRow.KamokuNameRightKakko = "】"
@@ -987,24 +987,24 @@ Public Class ZaiGtRengetsuTaishakuOutputCreateLogic
                                 If rows(j).NameKbn.Equals("0") Then
                                     '伝票表示名称
                                     resultRow.KamokuName = _
-                                        Replace(Replace(DentaHyojiMei(0).KamokuHyojiName, "　", ""), " ", "")
+                                        Replace(Replace(kamokuOrderRows(0).KamokuHyojiName, "　", ""), " ", "")
                                 ElseIf rows(j).NameKbn.Equals("1") Then
                                     '指定名称
                                     resultRow.KamokuName = _
                                         Replace(Replace(rows(j).ShiteiHyojiNameH, "　", ""), " ", "")
                                 End If
 
-                                If DentaHyojiMei(0).IsKasenKbnNull Then
+                                If kamokuOrderRows(0).IsKasenKbnNull Then
                                     resultRow.SetKasenKbnNull()
                                     resultRow.SetAmikakeKbnNull()
                                 Else
-                                    resultRow.KasenKbn = CInt(DentaHyojiMei(0).KasenKbn)
+                                    resultRow.KasenKbn = CInt(kamokuOrderRows(0).KasenKbn)
                                     ' AmikakeKbn always mirrors KasenKbn, and the two are null
                                     ' together.
                                     resultRow.AmikakeKbn = resultRow.KasenKbn
                                 End If
-                                If Not DentaHyojiMei(0).IsKamokuCodeNull Then
-                                    resultRow.KamokuCode = DentaHyojiMei(0).KamokuCodeChar
+                                If Not kamokuOrderRows(0).IsKamokuCodeNull Then
+                                    resultRow.KamokuCode = kamokuOrderRows(0).KamokuCodeChar
                                 End If
                                 ' The code output mode is taken from the order row of the
                                 ' account that supplied the name. If no account qualifies it
@@ -1124,7 +1124,7 @@ Public Class ZaiGtRengetsuTaishakuOutputCreateLogic
         Dim result As New CZaiRengetsuTaishakuOutputMeisaiData
         Dim resultRow As CZaiRengetsuTaishakuOutputMeisaiData.C_ZaiRengetsuTaishakuOutputMeisaiRow
         Dim rows As VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow()
-        Dim tight_zero_value As Decimal
+        Dim tougetsuZandaka As Decimal
 
         ' Total rows are taken unsorted here; MakeBumonYosanKanriOutputMeisai orders them
         ' together with the item rows.
@@ -1146,8 +1146,8 @@ Public Class ZaiGtRengetsuTaishakuOutputCreateLogic
                 '行連番
                 resultRow.GyoKbn = rows(j).GyoKbn
                 '行区分
-                Dim DentaHyojiKakkoKbn As String = rows(j).NameKakkoKbn
-                Select Case DentaHyojiKakkoKbn
+                Dim nameKakkoKbn As String = rows(j).NameKakkoKbn
+                Select Case nameKakkoKbn
                     Case "1"
                         resultRow.KamokuNameLeftKakko = "【"
                         resultRow.KamokuNameRightKakko = "】"
@@ -1184,9 +1184,9 @@ Public Class ZaiGtRengetsuTaishakuOutputCreateLogic
                     ElseIf rows(j).SeifuKbn.Equals("M") Then
                         resultRow.Zandaka1 = -1 * datas(0).Zandaka1
                     End If
-                    ' tight_zero_value ends as the balance of the output month, the last
+                    ' tougetsuZandaka ends as the balance of the output month, the last
                     ' column filled below, and feeds TokiHassei.
-                    tight_zero_value = resultRow.Zandaka1
+                    tougetsuZandaka = resultRow.Zandaka1
 
                 ElseIf kessanShiwake.Equals("0") Then
                     If rows(j).SeifuKbn.Equals("P") Then
@@ -1194,7 +1194,7 @@ Public Class ZaiGtRengetsuTaishakuOutputCreateLogic
                     ElseIf rows(j).SeifuKbn.Equals("M") Then
                         resultRow.Zandaka1 = -1 * datas(0).Zandaka1KessanNashi
                     End If
-                    tight_zero_value = resultRow.Zandaka1
+                    tougetsuZandaka = resultRow.Zandaka1
                 End If
 
                 If resultRow.Tsukisu >= 2 Then
@@ -1213,7 +1213,7 @@ Public Class ZaiGtRengetsuTaishakuOutputCreateLogic
                             resultRow.Zandaka2 = -1 * datas(0).Zandaka2KessanNashi
                         End If
                     End If
-                    tight_zero_value = resultRow.Zandaka2
+                    tougetsuZandaka = resultRow.Zandaka2
                 End If
                 If resultRow.Tsukisu >= 3 Then
                     If kessanShiwake.Equals("1") Then
@@ -1231,7 +1231,7 @@ Public Class ZaiGtRengetsuTaishakuOutputCreateLogic
                             resultRow.Zandaka3 = -1 * datas(0).Zandaka3KessanNashi
                         End If
                     End If
-                    tight_zero_value = resultRow.Zandaka3
+                    tougetsuZandaka = resultRow.Zandaka3
                 End If
                 If resultRow.Tsukisu >= 4 Then
                     If kessanShiwake.Equals("1") Then
@@ -1249,7 +1249,7 @@ Public Class ZaiGtRengetsuTaishakuOutputCreateLogic
                             resultRow.Zandaka4 = -1 * datas(0).Zandaka4KessanNashi
                         End If
                     End If
-                    tight_zero_value = resultRow.Zandaka4
+                    tougetsuZandaka = resultRow.Zandaka4
                 End If
                 If resultRow.Tsukisu >= 5 Then
                     If kessanShiwake.Equals("1") Then
@@ -1267,7 +1267,7 @@ Public Class ZaiGtRengetsuTaishakuOutputCreateLogic
                             resultRow.Zandaka5 = -1 * datas(0).Zandaka5KessanNashi
                         End If
                     End If
-                    tight_zero_value = resultRow.Zandaka5
+                    tougetsuZandaka = resultRow.Zandaka5
                 End If
                 If resultRow.Tsukisu >= 6 Then
                     If kessanShiwake.Equals("1") Then
@@ -1285,7 +1285,7 @@ Public Class ZaiGtRengetsuTaishakuOutputCreateLogic
                             resultRow.Zandaka6 = -1 * datas(0).Zandaka6KessanNashi
                         End If
                     End If
-                    tight_zero_value = resultRow.Zandaka6
+                    tougetsuZandaka = resultRow.Zandaka6
                 End If
                 If resultRow.Tsukisu >= 7 Then
                     If kessanShiwake.Equals("1") Then
@@ -1303,7 +1303,7 @@ Public Class ZaiGtRengetsuTaishakuOutputCreateLogic
                             resultRow.Zandaka7 = -1 * datas(0).Zandaka7KessanNashi
                         End If
                     End If
-                    tight_zero_value = resultRow.Zandaka7
+                    tougetsuZandaka = resultRow.Zandaka7
 
                 End If
 
@@ -1323,7 +1323,7 @@ Public Class ZaiGtRengetsuTaishakuOutputCreateLogic
                             resultRow.Zandaka8 = -1 * datas(0).Zandaka8KessanNashi
                         End If
                     End If
-                    tight_zero_value = resultRow.Zandaka8
+                    tougetsuZandaka = resultRow.Zandaka8
 
                 End If
                 If resultRow.Tsukisu >= 9 Then
@@ -1342,7 +1342,7 @@ Public Class ZaiGtRengetsuTaishakuOutputCreateLogic
                             resultRow.Zandaka9 = -1 * datas(0).Zandaka9KessanNashi
                         End If
                     End If
-                    tight_zero_value = resultRow.Zandaka9
+                    tougetsuZandaka = resultRow.Zandaka9
 
                 End If
                 If resultRow.Tsukisu >= 10 Then
@@ -1361,7 +1361,7 @@ Public Class ZaiGtRengetsuTaishakuOutputCreateLogic
                             resultRow.Zandaka10 = -1 * datas(0).Zandaka10KessanNashi
                         End If
                     End If
-                    tight_zero_value = resultRow.Zandaka10
+                    tougetsuZandaka = resultRow.Zandaka10
 
                 End If
                 If resultRow.Tsukisu >= 11 Then
@@ -1380,7 +1380,7 @@ Public Class ZaiGtRengetsuTaishakuOutputCreateLogic
                             resultRow.Zandaka11 = -1 * datas(0).Zandaka11KessanNashi
                         End If
                     End If
-                    tight_zero_value = resultRow.Zandaka11
+                    tougetsuZandaka = resultRow.Zandaka11
 
                 End If
                 If resultRow.Tsukisu >= 12 Then
@@ -1399,7 +1399,7 @@ Public Class ZaiGtRengetsuTaishakuOutputCreateLogic
                             resultRow.Zandaka12 = -1 * datas(0).Zandaka12KessanNashi
                         End If
                     End If
-                    tight_zero_value = resultRow.Zandaka12
+                    tougetsuZandaka = resultRow.Zandaka12
 
                 End If
                 If resultRow.Tsukisu >= 13 Then
@@ -1418,7 +1418,7 @@ Public Class ZaiGtRengetsuTaishakuOutputCreateLogic
                             resultRow.Zandaka13 = -1 * datas(0).Zandaka13KessanNashi
                         End If
                     End If
-                    tight_zero_value = resultRow.Zandaka13
+                    tougetsuZandaka = resultRow.Zandaka13
 
                 End If
 
@@ -1430,16 +1430,16 @@ Public Class ZaiGtRengetsuTaishakuOutputCreateLogic
                     If kessanShiwake.Equals("1") Then
 
                         If rows(j).SeifuKbn.Equals("P") Then
-                            resultRow.TokiHassei = tight_zero_value - datas(0).KishuZandaka
+                            resultRow.TokiHassei = tougetsuZandaka - datas(0).KishuZandaka
                         ElseIf rows(j).SeifuKbn.Equals("M") Then
-                            resultRow.TokiHassei = tight_zero_value - (datas(0).KishuZandaka * -1)
+                            resultRow.TokiHassei = tougetsuZandaka - (datas(0).KishuZandaka * -1)
                         End If
 
                     ElseIf kessanShiwake.Equals("0") Then
                         If rows(j).SeifuKbn.Equals("P") Then
-                            resultRow.TokiHassei = tight_zero_value - datas(0).KishuZandaka
+                            resultRow.TokiHassei = tougetsuZandaka - datas(0).KishuZandaka
                         ElseIf rows(j).SeifuKbn.Equals("M") Then
-                            resultRow.TokiHassei = tight_zero_value - (datas(0).KishuZandaka * -1)
+                            resultRow.TokiHassei = tougetsuZandaka - (datas(0).KishuZandaka * -1)
                         End If
                     End If
                 End If
