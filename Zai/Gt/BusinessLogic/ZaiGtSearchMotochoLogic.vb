@@ -588,7 +588,7 @@ Public Class ZaiGtSearchMotochoLogic
 			Dim kurikoshiZandaka As Decimal
 			Dim outTekiyo As String
 			Dim ruikeiTsuki As Integer
-			Dim wsddo As CZaiMotochoShiwakeDenpyoData.C_ZaiMotochoShiwakeDenpyoRow
+			Dim drZeigakuBunriShiwakeDenpyo As CZaiMotochoShiwakeDenpyoData.C_ZaiMotochoShiwakeDenpyoRow
 			Dim ZeigakuShiwakeCheckData As ZaiFw2ZeigakuShiwakeBunriOutputData     '税額分離結果のチェック用データ
 
 			i_TekiyoWhere = 0
@@ -637,7 +637,7 @@ Public Class ZaiGtSearchMotochoLogic
 
 			'摘要ごとに元帳を作成
 			While TekiyoWhereCnt >= i_TekiyoWhere
-				Dim wsdona() As CZaiMotochoShiwakeDenpyoData.C_ZaiMotochoShiwakeDenpyoRow
+				Dim drMotochoShiwakeDenpyo() As CZaiMotochoShiwakeDenpyoData.C_ZaiMotochoShiwakeDenpyoRow
 
 				nowTsukisu = 0
 				jikamokuNaibuId = 0
@@ -670,10 +670,10 @@ Public Class ZaiGtSearchMotochoLogic
 				' Closing entries sort after ordinary ones (KessanTsukiKbn first). The
 				' month-change logic relies on each month's rows being contiguous in this
 				' order.
-				wsdona = DirectCast(motochoShiwakeDenpyoDs.C_ZaiMotochoShiwakeDenpyo.Select("", "KessanTsukiKbn, DenpyoDate, DenpyoNumber, InputSortNumber, SerialNumber, IsZeinukiSeparation, AiteKamokuCode, AiteHojoCode"), CZaiMotochoShiwakeDenpyoData.C_ZaiMotochoShiwakeDenpyoRow())
+				drMotochoShiwakeDenpyo = DirectCast(motochoShiwakeDenpyoDs.C_ZaiMotochoShiwakeDenpyo.Select("", "KessanTsukiKbn, DenpyoDate, DenpyoNumber, InputSortNumber, SerialNumber, IsZeinukiSeparation, AiteKamokuCode, AiteHojoCode"), CZaiMotochoShiwakeDenpyoData.C_ZaiMotochoShiwakeDenpyoRow())
 				' The loop runs once more with i = row count. In that pass there is no row,
 				' and the month change flushes the last month's tax transfers and totals.
-				cntRecord = wsdona.Length
+				cntRecord = drMotochoShiwakeDenpyo.Length
 				maxcntRecord = cntRecord
 
 				wsMotoKariKingakuGetsukei = 0
@@ -688,22 +688,22 @@ Public Class ZaiGtSearchMotochoLogic
 				While cntRecord >= i
 
 					'摘要が指定されていない、または摘要が一致する場合
-					If tekiyoString_Now.Equals(String.Empty) OrElse maxcntRecord - 1 < i OrElse (i <= maxcntRecord - 1 AndAlso InStr(StrConv(wsdona(i).Tekiyo, VbStrConv.Wide), tekiyoString_Now) <> 0) Then
+					If tekiyoString_Now.Equals(String.Empty) OrElse maxcntRecord - 1 < i OrElse (i <= maxcntRecord - 1 AndAlso InStr(StrConv(drMotochoShiwakeDenpyo(i).Tekiyo, VbStrConv.Wide), tekiyoString_Now) <> 0) Then
 
 						'月数の設定
 						If i <= maxcntRecord - 1 Then
 							' Period-end rows take month 13. Other rows take the month whose
 							' valid range holds their date, or 0 if none does.
-							If wsdona(i).KessanKbn = "2" Then
+							If drMotochoShiwakeDenpyo(i).KessanKbn = "2" Then
 								'期末の場合月数は13を入れる
-								wsdona(i).Tsukisuu = 13
+								drMotochoShiwakeDenpyo(i).Tsukisuu = 13
 							Else
 								tsukisuResult = DirectCast(ZaiTsukisuDs.C_ZaiTsukisu.Select(
-								  "KikanFrom <= '" & wsdona(i).DenpyoDate & "' AND KikanTo >= '" & wsdona(i).DenpyoDate & "' AND YukoKbn = 1 "), CZaiTsukisuData.C_ZaiTsukisuRow())
+								  "KikanFrom <= '" & drMotochoShiwakeDenpyo(i).DenpyoDate & "' AND KikanTo >= '" & drMotochoShiwakeDenpyo(i).DenpyoDate & "' AND YukoKbn = 1 "), CZaiTsukisuData.C_ZaiTsukisuRow())
 								If tsukisuResult.Length = 0 Then
-									wsdona(i).Tsukisuu = 0
+									drMotochoShiwakeDenpyo(i).Tsukisuu = 0
 								Else
-									wsdona(i).Tsukisuu = tsukisuResult(0).Tsukisu
+									drMotochoShiwakeDenpyo(i).Tsukisuu = tsukisuResult(0).Tsukisu
 								End If
 							End If
 						End If
@@ -712,7 +712,7 @@ Public Class ZaiGtSearchMotochoLogic
 						tsukiChangeFlg = False
 						If (i > maxcntRecord - 1) Then
 							tsukiChangeFlg = True
-						ElseIf wsdona(i).Tsukisuu <> nowTsukisu Then
+						ElseIf drMotochoShiwakeDenpyo(i).Tsukisuu <> nowTsukisu Then
 							tsukiChangeFlg = True
 						End If
 
@@ -941,8 +941,8 @@ Public Class ZaiGtSearchMotochoLogic
 						If tsukiChangeFlg AndAlso i <= maxcntRecord - 1 Then
 							' jikamokuNaibuId is taken from the first row of each month. The
 							' tax account checks below compare against it.
-							jikamokuNaibuId = wsdona(i).JiKamokuNaibuID
-							nowTsukisu = wsdona(i).Tsukisuu
+							jikamokuNaibuId = drMotochoShiwakeDenpyo(i).JiKamokuNaibuID
+							nowTsukisu = drMotochoShiwakeDenpyo(i).Tsukisuu
 							wsMotoKariKingakuGetsukei = 0
 							wsMotoKashiKingakuGetsukei = 0
 							karibaraiKariShohizei = 0
@@ -1006,61 +1006,61 @@ Public Class ZaiGtSearchMotochoLogic
 						'明細行の出力
 						If i <= maxcntRecord - 1 Then
 							'月計金額に足す
-							wsMotoKariKingakuGetsukei = wsMotoKariKingakuGetsukei + wsdona(i).MotoKariKingaku
-							wsMotoKashiKingakuGetsukei = wsMotoKashiKingakuGetsukei + wsdona(i).MotoKashiKingaku
+							wsMotoKariKingakuGetsukei = wsMotoKariKingakuGetsukei + drMotochoShiwakeDenpyo(i).MotoKariKingaku
+							wsMotoKashiKingakuGetsukei = wsMotoKashiKingakuGetsukei + drMotochoShiwakeDenpyo(i).MotoKashiKingaku
 							'累計金額に足す
-							wsMotoKariKingakuRuikei = wsMotoKariKingakuRuikei + wsdona(i).MotoKariKingaku
-							wsMotoKashiKingakuRuikei = wsMotoKashiKingakuRuikei + wsdona(i).MotoKashiKingaku
+							wsMotoKariKingakuRuikei = wsMotoKariKingakuRuikei + drMotochoShiwakeDenpyo(i).MotoKariKingaku
+							wsMotoKashiKingakuRuikei = wsMotoKashiKingakuRuikei + drMotochoShiwakeDenpyo(i).MotoKashiKingaku
 
 							' The balance moves by debit minus credit for debit-normal
 							' accounts, and by credit minus debit for credit-normal ones.
 							' Example: debit-normal, balance 10,000, debit 3,000 gives 13,000.
 							If KariKashiKbn = KariKashiKbnKarikata Then
 
-								shiwakeZandaka = shiwakeZandaka + (wsdona(i).MotoKariKingaku - wsdona(i).MotoKashiKingaku)
+								shiwakeZandaka = shiwakeZandaka + (drMotochoShiwakeDenpyo(i).MotoKariKingaku - drMotochoShiwakeDenpyo(i).MotoKashiKingaku)
 
 							ElseIf KariKashiKbn = KariKashiKbnKashikata Then
 
-								shiwakeZandaka = shiwakeZandaka + (wsdona(i).MotoKashiKingaku - wsdona(i).MotoKariKingaku)
+								shiwakeZandaka = shiwakeZandaka + (drMotochoShiwakeDenpyo(i).MotoKashiKingaku - drMotochoShiwakeDenpyo(i).MotoKariKingaku)
 							End If
 
 							'仮経理の仕訳の場合、税額分離して消費税額を集計する
-							If jikamokuNaibuId <> karibaraiShohizeiNaibuID AndAlso jikamokuNaibuId <> KariukeShohizeiNaibuID AndAlso wsdona(i).JiInputKbn.Equals("2") AndAlso Not wsdona(i).IsMenzei Then
-								wsddo = wsdona(i)
+							If jikamokuNaibuId <> karibaraiShohizeiNaibuID AndAlso jikamokuNaibuId <> KariukeShohizeiNaibuID AndAlso drMotochoShiwakeDenpyo(i).JiInputKbn.Equals("2") AndAlso Not drMotochoShiwakeDenpyo(i).IsMenzei Then
+								drZeigakuBunriShiwakeDenpyo = drMotochoShiwakeDenpyo(i)
 
 								' The input set is cleared first so only the current entry is
 								' separated.
 								NoSoriZeigakuShiwakeBunriInputData.CShiwakeDs.M_ZaiShiwakeDenpyo.Clear()
-								NoSoriZeigakuShiwakeBunriInputData.CShiwakeDs.M_ZaiShiwakeDenpyo.ImportRow(wsddo)
+								NoSoriZeigakuShiwakeBunriInputData.CShiwakeDs.M_ZaiShiwakeDenpyo.ImportRow(drZeigakuBunriShiwakeDenpyo)
 								ZeigakuShiwakeCheckData = zeigakuShiwakeBunriLogic.ZeigakuShiwakeBunriDBLess(userContext, NoSoriZeigakuShiwakeBunriInputData, ZaiKanjoKamokuDs, komonsakiEarlyShohizeiInfoData, KariukeShohizeiNaibuID, karibaraiShohizeiNaibuID)
 
 								' In the separated result, row 1 is the tax line and row 0 is
 								' the main line. Tax is summed only when the tax line hits the
 								' provisional account on the same side where the main line
 								' hits the own account.
-								If ZeigakuShiwakeCheckData.BunriKbn AndAlso shohizeiSetting.GetShohizeiSetting(wsdona(i).DenpyoDate).DirectDebitKbn = "1" Then
+								If ZeigakuShiwakeCheckData.BunriKbn AndAlso shohizeiSetting.GetShohizeiSetting(drMotochoShiwakeDenpyo(i).DenpyoDate).DirectDebitKbn = "1" Then
 									'仮払消費税（借方）
-									If ZeigakuShiwakeCheckData.CShiwakeDs.M_ZaiShiwakeDenpyo(1).KariKamokuNaibuID = karibaraiShohizeiNaibuID AndAlso ZeigakuShiwakeCheckData.CShiwakeDs.M_ZaiShiwakeDenpyo(0).KariKamokuNaibuID = jikamokuNaibuId AndAlso wsddo.MotoKariKingaku <> 0 Then
-										karibaraiKariShohizei = karibaraiKariShohizei + wsddo.MotoKariShohizeiKingaku
+									If ZeigakuShiwakeCheckData.CShiwakeDs.M_ZaiShiwakeDenpyo(1).KariKamokuNaibuID = karibaraiShohizeiNaibuID AndAlso ZeigakuShiwakeCheckData.CShiwakeDs.M_ZaiShiwakeDenpyo(0).KariKamokuNaibuID = jikamokuNaibuId AndAlso drZeigakuBunriShiwakeDenpyo.MotoKariKingaku <> 0 Then
+										karibaraiKariShohizei = karibaraiKariShohizei + drZeigakuBunriShiwakeDenpyo.MotoKariShohizeiKingaku
 									End If
 									'仮払消費税（貸方）
-									If ZeigakuShiwakeCheckData.CShiwakeDs.M_ZaiShiwakeDenpyo(1).KashiKamokuNaibuID = karibaraiShohizeiNaibuID AndAlso ZeigakuShiwakeCheckData.CShiwakeDs.M_ZaiShiwakeDenpyo(0).KashiKamokuNaibuID = jikamokuNaibuId AndAlso wsddo.MotoKashiKingaku <> 0 Then
-										karibaraiKashiShohizei = karibaraiKashiShohizei + wsddo.MotoKashiShohizeiKingaku
+									If ZeigakuShiwakeCheckData.CShiwakeDs.M_ZaiShiwakeDenpyo(1).KashiKamokuNaibuID = karibaraiShohizeiNaibuID AndAlso ZeigakuShiwakeCheckData.CShiwakeDs.M_ZaiShiwakeDenpyo(0).KashiKamokuNaibuID = jikamokuNaibuId AndAlso drZeigakuBunriShiwakeDenpyo.MotoKashiKingaku <> 0 Then
+										karibaraiKashiShohizei = karibaraiKashiShohizei + drZeigakuBunriShiwakeDenpyo.MotoKashiShohizeiKingaku
 									End If
 									'仮受消費税（借方）
-									If ZeigakuShiwakeCheckData.CShiwakeDs.M_ZaiShiwakeDenpyo(1).KariKamokuNaibuID = KariukeShohizeiNaibuID AndAlso ZeigakuShiwakeCheckData.CShiwakeDs.M_ZaiShiwakeDenpyo(0).KariKamokuNaibuID = jikamokuNaibuId AndAlso wsddo.MotoKariKingaku <> 0 Then
-										kariukeKariShohizei = kariukeKariShohizei + wsddo.MotoKariShohizeiKingaku
+									If ZeigakuShiwakeCheckData.CShiwakeDs.M_ZaiShiwakeDenpyo(1).KariKamokuNaibuID = KariukeShohizeiNaibuID AndAlso ZeigakuShiwakeCheckData.CShiwakeDs.M_ZaiShiwakeDenpyo(0).KariKamokuNaibuID = jikamokuNaibuId AndAlso drZeigakuBunriShiwakeDenpyo.MotoKariKingaku <> 0 Then
+										kariukeKariShohizei = kariukeKariShohizei + drZeigakuBunriShiwakeDenpyo.MotoKariShohizeiKingaku
 									End If
 									'仮受消費税（貸方）
-									If ZeigakuShiwakeCheckData.CShiwakeDs.M_ZaiShiwakeDenpyo(1).KashiKamokuNaibuID = KariukeShohizeiNaibuID AndAlso ZeigakuShiwakeCheckData.CShiwakeDs.M_ZaiShiwakeDenpyo(0).KashiKamokuNaibuID = jikamokuNaibuId AndAlso wsddo.MotoKashiKingaku <> 0 Then
-										kariukeKashiShohizei = kariukeKashiShohizei + wsddo.MotoKashiShohizeiKingaku
+									If ZeigakuShiwakeCheckData.CShiwakeDs.M_ZaiShiwakeDenpyo(1).KashiKamokuNaibuID = KariukeShohizeiNaibuID AndAlso ZeigakuShiwakeCheckData.CShiwakeDs.M_ZaiShiwakeDenpyo(0).KashiKamokuNaibuID = jikamokuNaibuId AndAlso drZeigakuBunriShiwakeDenpyo.MotoKashiKingaku <> 0 Then
+										kariukeKashiShohizei = kariukeKashiShohizei + drZeigakuBunriShiwakeDenpyo.MotoKashiShohizeiKingaku
 									End If
 								End If
 							End If
 
 							' The slot number groups rows per ledger for the final sort and
 							' for page control.
-							wsdona(i).TekiyoMotochoNo = i_TekiyoWhere
+							drMotochoShiwakeDenpyo(i).TekiyoMotochoNo = i_TekiyoWhere
 
 							'年の設定
 							tsukisuResult = DirectCast(ZaiTsukisuDs.C_ZaiTsukisu.Select(
@@ -1069,38 +1069,38 @@ Public Class ZaiGtSearchMotochoLogic
 							' The year is the era year of the month end date, or 0 when the
 							' month is not found.
 							If tsukisuResult.Length = 0 Then
-								wsdona(i).MotoYY = 0
+								drMotochoShiwakeDenpyo(i).MotoYY = 0
 							Else
-								wsdona(i).MotoYY = wDateUtil.ToJapaneseEra(tsukisuResult(0).KikanTo).Year
+								drMotochoShiwakeDenpyo(i).MotoYY = wDateUtil.ToJapaneseEra(tsukisuResult(0).KikanTo).Year
 							End If
 
 							'月日の設定
-							wsdona(i).MotoMMDD = Framework.Library.Strings.Right(Space(1) & Month(wsdona(i).DenpyoDate), 2) & "." & Framework.Library.Strings.Right(Space(1) & Day(wsdona(i).DenpyoDate), 2)
+							drMotochoShiwakeDenpyo(i).MotoMMDD = Framework.Library.Strings.Right(Space(1) & Month(drMotochoShiwakeDenpyo(i).DenpyoDate), 2) & "." & Framework.Library.Strings.Right(Space(1) & Day(drMotochoShiwakeDenpyo(i).DenpyoDate), 2)
 
-							wsdona(i).Zandaka = shiwakeZandaka
+							drMotochoShiwakeDenpyo(i).Zandaka = shiwakeZandaka
 
 							'免税事業者の場合は税区分を表示しない
-							If wsdona(i).IsMenzei Then
-								wsdona(i).JiZeiritsuKbnName = ""
-								wsdona(i).JiZeiritsuKbn = ""
-								wsdona(i).JiInputKbn = ""
-								wsdona(i).JiInputKbnName = ""
+							If drMotochoShiwakeDenpyo(i).IsMenzei Then
+								drMotochoShiwakeDenpyo(i).JiZeiritsuKbnName = ""
+								drMotochoShiwakeDenpyo(i).JiZeiritsuKbn = ""
+								drMotochoShiwakeDenpyo(i).JiInputKbn = ""
+								drMotochoShiwakeDenpyo(i).JiInputKbnName = ""
 
-								wsdona(i).JiKazeiKbn = 0
-								wsdona(i).JiKazeiKbnName = ""
+								drMotochoShiwakeDenpyo(i).JiKazeiKbn = 0
+								drMotochoShiwakeDenpyo(i).JiKazeiKbnName = ""
 							End If
 
 							'仕入控除按分を行わない場合の課税区分名の置き換え
 							If Not NullReplace.NBool(KomonsakiDs.M_CmmKomonsakiInfo(0).ShirekojoAnbunKbn) Then
-								If wsdona(i).JiKazeiKbnName.Equals("＊") OrElse
-								   wsdona(i).JiKazeiKbnName.Equals("＃") OrElse
-								   wsdona(i).JiKazeiKbnName.Equals("＄") Then
-									wsdona(i).JiKazeiKbnName = "課"
+								If drMotochoShiwakeDenpyo(i).JiKazeiKbnName.Equals("＊") OrElse
+								   drMotochoShiwakeDenpyo(i).JiKazeiKbnName.Equals("＃") OrElse
+								   drMotochoShiwakeDenpyo(i).JiKazeiKbnName.Equals("＄") Then
+									drMotochoShiwakeDenpyo(i).JiKazeiKbnName = "課"
 								End If
-								If wsdona(i).JiKazeiKbnName.Equals("＆") OrElse
-								   wsdona(i).JiKazeiKbnName.Equals("∬") OrElse
-								   wsdona(i).JiKazeiKbnName.Equals("§") Then
-									wsdona(i).JiKazeiKbnName = "特"
+								If drMotochoShiwakeDenpyo(i).JiKazeiKbnName.Equals("＆") OrElse
+								   drMotochoShiwakeDenpyo(i).JiKazeiKbnName.Equals("∬") OrElse
+								   drMotochoShiwakeDenpyo(i).JiKazeiKbnName.Equals("§") Then
+									drMotochoShiwakeDenpyo(i).JiKazeiKbnName = "特"
 								End If
 							End If
 
@@ -1109,10 +1109,10 @@ Public Class ZaiGtSearchMotochoLogic
 							' hikazei is the display name of the account's own default tax
 							' class. It is looked up only for 不, 輸, ヒ and 非 entries and is
 							' empty otherwise.
-							If wsdona(i).JiKazeiKbnName.Equals("不") _
-									OrElse wsdona(i).JiKazeiKbnName.Equals("輸") _
-									OrElse wsdona(i).JiKazeiKbnName.Equals("ヒ") _
-									OrElse wsdona(i).JiKazeiKbnName.Equals("非") Then
+							If drMotochoShiwakeDenpyo(i).JiKazeiKbnName.Equals("不") _
+									OrElse drMotochoShiwakeDenpyo(i).JiKazeiKbnName.Equals("輸") _
+									OrElse drMotochoShiwakeDenpyo(i).JiKazeiKbnName.Equals("ヒ") _
+									OrElse drMotochoShiwakeDenpyo(i).JiKazeiKbnName.Equals("非") Then
 								Dim selectTax As ZaiKazeiKbnData.M_ZaiKazeiKbnRow()
 								selectTax = DirectCast(ZaiKazeiKbnDs.M_ZaiKazeiKbn.Select("KazeiKbn = " & KazeiKbn), ZaiKazeiKbnData.M_ZaiKazeiKbnRow())
 								If selectTax.Length <> 0 Then
@@ -1122,61 +1122,61 @@ Public Class ZaiGtSearchMotochoLogic
 
 							'上段（入力区分・課税区分）の設定
 							If ZaiOutputStyleDs.M_ZaiOutputStyle(0).MotoKazeiKbnOutputKbn.Equals("0") Then
-								If wsdona(i).JiKazeiKbnName.Equals("不") _
-									OrElse wsdona(i).JiKazeiKbnName.Equals("輸") _
-									OrElse wsdona(i).JiKazeiKbnName.Equals("ヒ") _
-									OrElse wsdona(i).JiKazeiKbnName.Equals("非") _
-									OrElse wsdona(i).JiKazeiKbnName.Equals("") Then
-									If wsdona(i).JiKazeiKbnName.Equals(hikazei) _
+								If drMotochoShiwakeDenpyo(i).JiKazeiKbnName.Equals("不") _
+									OrElse drMotochoShiwakeDenpyo(i).JiKazeiKbnName.Equals("輸") _
+									OrElse drMotochoShiwakeDenpyo(i).JiKazeiKbnName.Equals("ヒ") _
+									OrElse drMotochoShiwakeDenpyo(i).JiKazeiKbnName.Equals("非") _
+									OrElse drMotochoShiwakeDenpyo(i).JiKazeiKbnName.Equals("") Then
+									If drMotochoShiwakeDenpyo(i).JiKazeiKbnName.Equals(hikazei) _
 										AndAlso ZaiOutputStyleDs.M_ZaiOutputStyle(0).MotoKazeiKbnRyakuShikiOutputKbn.Equals("1") Then
-										wsdona(i).JiJodanInputKazeiKbnName = String.Empty
+										drMotochoShiwakeDenpyo(i).JiJodanInputKazeiKbnName = String.Empty
 									Else
-										wsdona(i).JiJodanInputKazeiKbnName = wsdona(i).JiKazeiKbnName & Space(3)
+										drMotochoShiwakeDenpyo(i).JiJodanInputKazeiKbnName = drMotochoShiwakeDenpyo(i).JiKazeiKbnName & Space(3)
 									End If
 								Else
-									wsdona(i).JiJodanInputKazeiKbnName = wsdona(i).JiInputKbnName & Space(1) & wsdona(i).JiKazeiKbnName
+									drMotochoShiwakeDenpyo(i).JiJodanInputKazeiKbnName = drMotochoShiwakeDenpyo(i).JiInputKbnName & Space(1) & drMotochoShiwakeDenpyo(i).JiKazeiKbnName
 								End If
 							Else
-								If wsdona(i).JiKazeiKbnName.Equals("不") _
-										OrElse wsdona(i).JiKazeiKbnName.Equals("輸") _
-										OrElse wsdona(i).JiKazeiKbnName.Equals("ヒ") _
-										OrElse wsdona(i).JiKazeiKbnName.Equals("非") _
-										OrElse wsdona(i).JiKazeiKbnName.Equals("") Then
-									If wsdona(i).JiKazeiKbn.Equals(0) _
-										AndAlso wsdona(i).JiKazeiKbn.Equals(KazeiKbn) _
+								If drMotochoShiwakeDenpyo(i).JiKazeiKbnName.Equals("不") _
+										OrElse drMotochoShiwakeDenpyo(i).JiKazeiKbnName.Equals("輸") _
+										OrElse drMotochoShiwakeDenpyo(i).JiKazeiKbnName.Equals("ヒ") _
+										OrElse drMotochoShiwakeDenpyo(i).JiKazeiKbnName.Equals("非") _
+										OrElse drMotochoShiwakeDenpyo(i).JiKazeiKbnName.Equals("") Then
+									If drMotochoShiwakeDenpyo(i).JiKazeiKbn.Equals(0) _
+										AndAlso drMotochoShiwakeDenpyo(i).JiKazeiKbn.Equals(KazeiKbn) _
 										AndAlso ZaiOutputStyleDs.M_ZaiOutputStyle(0).MotoKazeiKbnRyakuShikiOutputKbn.Equals("1") Then
-										wsdona(i).JiJodanInputKazeiKbnName = String.Empty
+										drMotochoShiwakeDenpyo(i).JiJodanInputKazeiKbnName = String.Empty
 									Else
-										wsdona(i).JiJodanInputKazeiKbnName = wsdona(i).JiKazeiKbn.ToString.PadLeft(5)
+										drMotochoShiwakeDenpyo(i).JiJodanInputKazeiKbnName = drMotochoShiwakeDenpyo(i).JiKazeiKbn.ToString.PadLeft(5)
 									End If
 								Else
-									wsdona(i).JiJodanInputKazeiKbnName = wsdona(i).JiInputKbnName & Space(1) & wsdona(i).JiKazeiKbn.ToString.PadLeft(2)
+									drMotochoShiwakeDenpyo(i).JiJodanInputKazeiKbnName = drMotochoShiwakeDenpyo(i).JiInputKbnName & Space(1) & drMotochoShiwakeDenpyo(i).JiKazeiKbn.ToString.PadLeft(2)
 								End If
 							End If
 
 							'下段（税率区分）の設定
-							If wsdona(i).JiKazeiKbnName.Equals("不") _
-								OrElse wsdona(i).JiKazeiKbnName.Equals("輸") _
-								OrElse wsdona(i).JiKazeiKbnName.Equals("ヒ") _
-								OrElse wsdona(i).JiKazeiKbnName.Equals("非") _
-								OrElse wsdona(i).JiKazeiKbnName.Equals("") Then
-								wsdona(i).JiGedanZeiritsuKbnName = ""
+							If drMotochoShiwakeDenpyo(i).JiKazeiKbnName.Equals("不") _
+								OrElse drMotochoShiwakeDenpyo(i).JiKazeiKbnName.Equals("輸") _
+								OrElse drMotochoShiwakeDenpyo(i).JiKazeiKbnName.Equals("ヒ") _
+								OrElse drMotochoShiwakeDenpyo(i).JiKazeiKbnName.Equals("非") _
+								OrElse drMotochoShiwakeDenpyo(i).JiKazeiKbnName.Equals("") Then
+								drMotochoShiwakeDenpyo(i).JiGedanZeiritsuKbnName = ""
 							Else
 
 								'請求区分を取得
 								Dim shiwakeSeikyuKbnList As ReadOnlyCollection(Of Fw.Data.ZaiFwSeikyuKbnData)
-								shiwakeSeikyuKbnList = New Fw.BusinessLogic.ZaiFwSeikyuKbnLogic().GetSeikyuKbn(userContext, wsdona(i).DenpyoDate, ZaiBasicInfoDs.M_ZaiBasicInfo(0).UseKeikasochiOutSide, ZaiBasicInfoDs.M_ZaiBasicInfo(0).UseKeikasochiKimatsu)
+								shiwakeSeikyuKbnList = New Fw.BusinessLogic.ZaiFwSeikyuKbnLogic().GetSeikyuKbn(userContext, drMotochoShiwakeDenpyo(i).DenpyoDate, ZaiBasicInfoDs.M_ZaiBasicInfo(0).UseKeikasochiOutSide, ZaiBasicInfoDs.M_ZaiBasicInfo(0).UseKeikasochiKimatsu)
 
 								' The request-kind abbreviation is appended only when the
 								' entry's kind is valid at its date and its ControlKbn is not
 								' "0".
-								Dim zaiFwSeikyuKbnRow As Fw.Data.ZaiFwSeikyuKbnData = shiwakeSeikyuKbnList.FirstOrDefault(Function(kbnRow) kbnRow.SeikyuKbn = wsdona(i).JiSeikyuKbn)
-								wsdona(i).JiGedanZeiritsuKbnName = wsdona(i).JiZeiritsuKbnName.Replace("0%", "%").Replace(".0%", "%") _
+								Dim zaiFwSeikyuKbnRow As Fw.Data.ZaiFwSeikyuKbnData = shiwakeSeikyuKbnList.FirstOrDefault(Function(kbnRow) kbnRow.SeikyuKbn = drMotochoShiwakeDenpyo(i).JiSeikyuKbn)
+								drMotochoShiwakeDenpyo(i).JiGedanZeiritsuKbnName = drMotochoShiwakeDenpyo(i).JiZeiritsuKbnName.Replace("0%", "%").Replace(".0%", "%") _
 																	& If(zaiFwSeikyuKbnRow Is Nothing OrElse zaiFwSeikyuKbnRow.ControlKbn = "0", "", zaiFwSeikyuKbnRow.Ryakusho)
 
 							End If
 
-							CZaiShiwakeDenpyoDs.C_ZaiMotochoShiwakeDenpyo.ImportRow(wsdona(i))
+							CZaiShiwakeDenpyoDs.C_ZaiMotochoShiwakeDenpyo.ImportRow(drMotochoShiwakeDenpyo(i))
 						End If
 					End If
 
