@@ -169,9 +169,9 @@ Public Class ZaiGtShisanhyoFormOutputCreateLogic
         Me.outputStyleRow = outputResultClass.OutputStyleDs.M_ZaiOutputStyle.Rows(0)
 
         Dim jimushoInfoDac As New CmmJimushoInfoDac
-        Dim OshirasePaperInfoData As CmmJimushoInfoData = jimushoInfoDac.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID, Nothing, Nothing, 0)
-        ZaiFwCommonLogic.ClearJimushoName(userContext, OshirasePaperInfoData)
-        Dim oshirasePaperInfoRow As CmmJimushoInfoData.M_CmmJimushoInfoRow = OshirasePaperInfoData.M_CmmJimushoInfo.Rows(0)
+        Dim jimushoInfoData As CmmJimushoInfoData = jimushoInfoDac.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID, Nothing, Nothing, 0)
+        ZaiFwCommonLogic.ClearJimushoName(userContext, jimushoInfoData)
+        Dim jimushoInfoRow As CmmJimushoInfoData.M_CmmJimushoInfoRow = jimushoInfoData.M_CmmJimushoInfo.Rows(0)
 
         Dim basicInfoDac As New ZaiBasicInfoDac
         Dim basicinfoData As ZaiBasicInfoData = basicInfoDac.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID, Nothing, Nothing, 0)
@@ -438,7 +438,7 @@ Public Class ZaiGtShisanhyoFormOutputCreateLogic
             shisanhyoFormHeaderDs(i).C_ZaiShisanhyoFormHeader.NewC_ZaiShisanhyoFormHeaderRow
             shisanhyoFormHeaderRow = CType(shisanhyoFormHeaderDs(i).C_ZaiShisanhyoFormHeader.NewRow, CZaiShisanhyoFormHeaderData.C_ZaiShisanhyoFormHeaderRow)
 
-            shisanhyoFormHeaderRow = Me.GetHeaderData(shisanhyoFormHeaderRow, tsukisuFromDataRow, tsukisuToDataRow, tsukisuCurrentDataRow, oshirasePaperInfoRow, getTsukisuDataResult, userContext, shoriTsuki)
+            shisanhyoFormHeaderRow = Me.GetHeaderData(shisanhyoFormHeaderRow, tsukisuFromDataRow, tsukisuToDataRow, tsukisuCurrentDataRow, jimushoInfoRow, getTsukisuDataResult, userContext, shoriTsuki)
 
             'ヘッダー行の追加
             shisanhyoFormHeaderDs(i).C_ZaiShisanhyoFormHeader.AddC_ZaiShisanhyoFormHeaderRow(shisanhyoFormHeaderRow)
