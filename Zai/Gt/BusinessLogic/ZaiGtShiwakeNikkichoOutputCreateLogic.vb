@@ -45,7 +45,7 @@ Public Class ZaiGtShiwakeNikkichoOutputCreateLogic
             Dim zaiInfo As Fw.Data.ZaiBasicInfoData = CType(New Fw.DataAccess.ZaiBasicInfoDac().SelectInfo(userContext.JimushoID, _
                                                             userContext.Komonsaki.NaibuID, Nothing, Nothing, 0), Fw.Data.ZaiBasicInfoData)
 
-            Dim ctsukiDr As Fw2.Data.CZaiShiwakeNikkichoMeisaiData
+            Dim meisaiDr As Fw2.Data.CZaiShiwakeNikkichoMeisaiData
             Dim gokeiDr As Fw2.Data.CZaiShiwakeNikkichoGokeiData
             Dim headerDr As Fw2.Data.CZaiShiwakeNikkichoHeaderData
             Dim pageNumber As Integer
@@ -190,7 +190,7 @@ Public Class ZaiGtShiwakeNikkichoOutputCreateLogic
             shiwakeHeaderList = New ArrayList
             shiwakeGokeiList = New ArrayList
 
-            ctsukiDr = New Fw2.Data.CZaiShiwakeNikkichoMeisaiData
+            meisaiDr = New Fw2.Data.CZaiShiwakeNikkichoMeisaiData
             headerDr = New Fw2.Data.CZaiShiwakeNikkichoHeaderData
             gokeiDr = New Fw2.Data.CZaiShiwakeNikkichoGokeiData
 
@@ -204,8 +204,8 @@ Public Class ZaiGtShiwakeNikkichoOutputCreateLogic
                 ' detail, header and footer sets are stored and fresh ones started. Keys
                 ' (A,1), (A,1), (A,2) give two pages.
                 If i <> 0 AndAlso (befbumonKey <> searchKekkaInfo.BumonKey Or befTukisu <> searchKekkaInfo.Tsukisu) Then
-                    shiwakeMeisaiList.Add(ctsukiDr)
-                    ctsukiDr = New Fw2.Data.CZaiShiwakeNikkichoMeisaiData
+                    shiwakeMeisaiList.Add(meisaiDr)
+                    meisaiDr = New Fw2.Data.CZaiShiwakeNikkichoMeisaiData
                     shiwakeHeaderList.Add(headerDr)
                     headerDr = New Fw2.Data.CZaiShiwakeNikkichoHeaderData
                     shiwakeGokeiList.Add(gokeiDr)
@@ -217,7 +217,7 @@ Public Class ZaiGtShiwakeNikkichoOutputCreateLogic
 
                 '明細行の追加
                 Dim cTsukiMeisaiDr As Fw2.Data.CZaiShiwakeNikkichoMeisaiData.C_ZaiShiwakeNikkichoMeisaiRow
-                cTsukiMeisaiDr = ctsukiDr.C_ZaiShiwakeNikkichoMeisai.NewC_ZaiShiwakeNikkichoMeisaiRow
+                cTsukiMeisaiDr = meisaiDr.C_ZaiShiwakeNikkichoMeisai.NewC_ZaiShiwakeNikkichoMeisaiRow
                 cTsukiMeisaiDr.SerialNumber = searchKekkaInfo.SerialNumber
                 cTsukiMeisaiDr.DenpyoNumber = searchKekkaInfo.DenpyoNumber
                 ' Month and day are each right-aligned to two characters, so 5 March prints as
@@ -310,7 +310,7 @@ Public Class ZaiGtShiwakeNikkichoOutputCreateLogic
                 cTsukiMeisaiDr.IsMenzei = searchKekkaInfo.IsMenzei
                 cTsukiMeisaiDr.NInvoceAddName = searchKekkaInfo.NInvoceAddName
 
-                ctsukiDr.C_ZaiShiwakeNikkichoMeisai.AddC_ZaiShiwakeNikkichoMeisaiRow(cTsukiMeisaiDr)
+                meisaiDr.C_ZaiShiwakeNikkichoMeisai.AddC_ZaiShiwakeNikkichoMeisaiRow(cTsukiMeisaiDr)
 
                 'ヘッダーが作成されていないとき、ヘッダー行を追加
                 If headerDr.C_ZaiGtShiwakeNikkichoHeader.Rows.Count = 0 Then
@@ -487,7 +487,7 @@ Public Class ZaiGtShiwakeNikkichoOutputCreateLogic
 
                 ' The last row is never followed by a key change, so its page is stored here.
                 If i = _shiwakeSearchKekkaInfo.C_ZaiShiwakeSearchKekkaInfo.Rows.Count - 1 Then
-                    shiwakeMeisaiList.Add(ctsukiDr)
+                    shiwakeMeisaiList.Add(meisaiDr)
                     shiwakeHeaderList.Add(headerDr)
                     shiwakeGokeiList.Add(gokeiDr)
                 End If
