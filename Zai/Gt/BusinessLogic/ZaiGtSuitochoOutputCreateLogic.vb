@@ -429,15 +429,13 @@ Public Class ZaiGtSuitochoOutputCreateLogic
         Dim firstFg As Boolean = True '1度目のループ
         Dim isUseHojo As Boolean
         Dim preKojoCode As String
-        ' page holds the previous section's JiKamokuCode for the comparison below; it is not a
-        ' page number.
-        Dim page As Integer
+        Dim preKamokuCode As Integer
         ' pagefuyo counts headers. Each detail row gets the counter of the header above it,
         ' which is what ties details to headers. Example: rows up to the first 71/80/81 row
         ' get 1, and the rows after it get 2.
         Dim pagefuyo As Integer = 0
         Dim kamokuNaibuId As DataTable
-        Dim homaxDic As DataView
+        Dim motochoResultView As DataView
         Dim headerResult As CZaiMotochoHeaderData
         Dim meisaiResult As CZaiMotochoMeisaiData
         Dim headerRow As CZaiMotochoHeaderData.C_ZaiMotochoHeaderRow
@@ -469,13 +467,13 @@ Public Class ZaiGtSuitochoOutputCreateLogic
         isTokuteiKazeiShiireUmu = False
 
         '勘定科目番号・補助科目番号・課税区分の重複を除いたデータセットの生成
-        homaxDic = motochoResultData.C_ZaiMotochoResult.DefaultView
+        motochoResultView = motochoResultData.C_ZaiMotochoResult.DefaultView
         ' This holds one row per distinct account, sub-account and tax category combination in
         ' this book. It is used below to test whether any entry of the account uses one of the
         ' listed tax categories.
-        kamokuNaibuId = homaxDic.ToTable("DistinctTable", True, "JiKamokuNaibuID", "JiHojoNaibuID", "JiKazeiKbn")
+        kamokuNaibuId = motochoResultView.ToTable("DistinctTable", True, "JiKamokuNaibuID", "JiHojoNaibuID", "JiKazeiKbn")
         isUseHojo = False
-        page = 0
+        preKamokuCode = 0
         preKojoCode = System.String.Empty
 
         '事項データセットのレコード数ループ(FOR分)
@@ -487,11 +485,11 @@ Public Class ZaiGtSuitochoOutputCreateLogic
             If firstFg = True Then
                 '科目コードまたは補助コードが前の帳簿と異なる場合
 
-                If Not motochoResultData.C_ZaiMotochoResult(i).JiKamokuCode.Equals(page) _
+                If Not motochoResultData.C_ZaiMotochoResult(i).JiKamokuCode.Equals(preKamokuCode) _
                     OrElse Not motochoResultData.C_ZaiMotochoResult(i).JiHojoCode.Equals(preKojoCode) Then
 
                     isUseHojo = motochoResultData.C_ZaiMotochoResult(i).JiHojoShiyoKbn
-                    page = motochoResultData.C_ZaiMotochoResult(i).JiKamokuCode
+                    preKamokuCode = motochoResultData.C_ZaiMotochoResult(i).JiKamokuCode
                     preKojoCode = motochoResultData.C_ZaiMotochoResult(i).JiHojoCode
 
                     '【条件】補助科目使用区分が有効かつ、補助科目が設定されてる場合
