@@ -125,18 +125,18 @@ Public Class ZaiGtHokokushikiShisanhyoOutputEditControl_exl
         ' nothing is copied and HyoKbn 3 stays as it is.
         If 0 < Me.shisanhyoHakushiA4MeisaiRow3.Length AndAlso 0 < Me.shisanhyoHakushiA4MeisaiRow4.Length Then
 
-            Dim SeikanyuRimokuRow As CZaiShisanhyoHakushiA4MeisaiData.C_ZaiShisanhyoHakushiA4MeisaiRow = Nothing
-            SeikanyuRimokuRow = customizeData.ShisanhyoHakushiA4MeisaiDs(customizeData.HairetsuNumber).C_ZaiShisanhyoHakushiA4Meisai.NewC_ZaiShisanhyoHakushiA4MeisaiRow()
+            Dim meisaiRow As CZaiShisanhyoHakushiA4MeisaiData.C_ZaiShisanhyoHakushiA4MeisaiRow = Nothing
+            meisaiRow = customizeData.ShisanhyoHakushiA4MeisaiDs(customizeData.HairetsuNumber).C_ZaiShisanhyoHakushiA4Meisai.NewC_ZaiShisanhyoHakushiA4MeisaiRow()
 
             ' Every column of the last HyoKbn 4 row, in sort order, is copied and only HyoKbn
             ' changes to 3. The new row keeps its GyoRenban, GyoKbn and KamokuCode, so those
             ' keys decide where it lands in the HyoKbn 3 order; it is not forced to the end.
-            SeikanyuRimokuRow.ItemArray = Me.shisanhyoHakushiA4MeisaiRow4(Me.shisanhyoHakushiA4MeisaiRow4.Length - 1).ItemArray
-            SeikanyuRimokuRow.HyoKbn = 3
+            meisaiRow.ItemArray = Me.shisanhyoHakushiA4MeisaiRow4(Me.shisanhyoHakushiA4MeisaiRow4.Length - 1).ItemArray
+            meisaiRow.HyoKbn = 3
             ' The row is added to the table held by info.Customize, so it is still there after
             ' this method returns. It must be added before the selections below, because they
             ' would not see it otherwise.
-            customizeData.ShisanhyoHakushiA4MeisaiDs(customizeData.HairetsuNumber).C_ZaiShisanhyoHakushiA4Meisai.AddC_ZaiShisanhyoHakushiA4MeisaiRow(SeikanyuRimokuRow)
+            customizeData.ShisanhyoHakushiA4MeisaiDs(customizeData.HairetsuNumber).C_ZaiShisanhyoHakushiA4Meisai.AddC_ZaiShisanhyoHakushiA4MeisaiRow(meisaiRow)
         End If
 
         ' Only the first header row is read. An empty header table fails here, before the form
