@@ -2316,12 +2316,12 @@ Public Class ZaiGtKanjoshikiShisanhyoOutputEdit
     Dim rightRowCount As Integer = Me.GetOutputRowCount(Me.dataSourceR)
     Dim leftRowCount As Integer = Me.GetOutputRowCount(Me.dataSourceL)
 
-    Dim amirideRow As Integer
+    Dim largerRowCount As Integer
 
     If leftRowCount <= rightRowCount Then
-      amirideRow = rightRowCount
+      largerRowCount = rightRowCount
     Else
-      amirideRow = leftRowCount
+      largerRowCount = leftRowCount
     End If
 
     Dim pageCount As Integer
@@ -2331,17 +2331,17 @@ Public Class ZaiGtKanjoshikiShisanhyoOutputEdit
       ' With automatic spacing and the designer heights: breakdown pages and 37 or more rows use
       ' 0.18 in rows, 28 to 36 rows use 0.27, and 1 to 27 use 0.36. An empty page keeps maxRow
       ' and leaves the header counts as they are.
-      If Me.outputUchiwakeFlg OrElse Me.maxRowM + 1 <= amirideRow Then
+      If Me.outputUchiwakeFlg OrElse Me.maxRowM + 1 <= largerRowCount Then
         pageMaxRow = Me.maxRowS
         groupHeaderRow = 4
         pLgroupHeaderRow = 2
 
-      ElseIf Me.maxRowL + 1 <= amirideRow AndAlso amirideRow <= Me.maxRowM Then
+      ElseIf Me.maxRowL + 1 <= largerRowCount AndAlso largerRowCount <= Me.maxRowM Then
         pageMaxRow = Me.maxRowM
         groupHeaderRow = 3
         pLgroupHeaderRow = 1
 
-      ElseIf 1 <= amirideRow AndAlso amirideRow <= Me.maxRowL Then
+      ElseIf 1 <= largerRowCount AndAlso largerRowCount <= Me.maxRowL Then
         pageMaxRow = Me.maxRowL
         groupHeaderRow = 2
         pLgroupHeaderRow = 1
@@ -2354,10 +2354,10 @@ Public Class ZaiGtKanjoshikiShisanhyoOutputEdit
     End If
 
     pageCount = 1
-    If 0 < amirideRow - pageMaxRow Then
+    If 0 < largerRowCount - pageMaxRow Then
       ' Example: 120 rows at 54 per page gives 1 + roundup(66 / 54) = 3 pages. Only whether it
       ' exceeds 1 is used below.
-      pageCount = pageCount + CInt(Framework.Library.Math.RoundUp((amirideRow - pageMaxRow) / pageMaxRow, 0))
+      pageCount = pageCount + CInt(Framework.Library.Math.RoundUp((largerRowCount - pageMaxRow) / pageMaxRow, 0))
     End If
 
     Dim maxRowCount As Integer
@@ -2441,7 +2441,7 @@ Public Class ZaiGtKanjoshikiShisanhyoOutputEdit
   ''' </summary>
   Private Sub SetGyokanSize(ByVal shoriKbn As Integer, ByVal rightCount As Integer)
 
-    Dim amirideRow As Integer
+    Dim largerRowCount As Integer
 
     If Me.outputStyleRow.ShisanhyoGyokanKbn.Equals("0") Then
       ' Only a middle choice turns the header shift back on.
@@ -2457,15 +2457,15 @@ Public Class ZaiGtKanjoshikiShisanhyoOutputEdit
         uSumLenR = rightCount * groupHeaderRow + Me.shisanhyoHakushiMeisaiRowR.Length
 
         If uSumLenL <= uSumLenR Then
-          amirideRow = uSumLenR
+          largerRowCount = uSumLenR
         Else
-          amirideRow = uSumLenL
+          largerRowCount = uSumLenL
         End If
 
         ' Example with maxRowL 27: a left table of 20 rows and 22 right rows in 2 sections give
         ' 2 + 20 = 22 and 4 + 22 = 26. Since 26 ≤ 26, large spacing is used. A page with 0 rows
         ' passes neither test and ends at the densest spacing.
-        If 1 <= amirideRow AndAlso amirideRow <= Me.maxRowL - 1 Then
+        If 1 <= largerRowCount AndAlso largerRowCount <= Me.maxRowL - 1 Then
           gyokanAutoSize = "1"
           Return
         End If
@@ -2478,12 +2478,12 @@ Public Class ZaiGtKanjoshikiShisanhyoOutputEdit
         uSumLenR = rightCount * groupHeaderRow + Me.shisanhyoHakushiMeisaiRowR.Length
 
         If uSumLenL <= uSumLenR Then
-          amirideRow = uSumLenR
+          largerRowCount = uSumLenR
         Else
-          amirideRow = uSumLenL
+          largerRowCount = uSumLenL
         End If
 
-        If Me.maxRowL <= amirideRow AndAlso amirideRow <= Me.maxRowM - 1 Then
+        If Me.maxRowL <= largerRowCount AndAlso largerRowCount <= Me.maxRowM - 1 Then
           gyokanJidoMiddleSize = True
           gyokanAutoSize = "2"
           Return
@@ -2512,12 +2512,12 @@ Public Class ZaiGtKanjoshikiShisanhyoOutputEdit
         End If
 
         If uSumLenL <= uSumLenR Then
-          amirideRow = uSumLenR
+          largerRowCount = uSumLenR
         Else
-          amirideRow = uSumLenL
+          largerRowCount = uSumLenL
         End If
 
-        If 1 <= amirideRow AndAlso amirideRow <= Me.maxRowL - 1 Then
+        If 1 <= largerRowCount AndAlso largerRowCount <= Me.maxRowL - 1 Then
           gyokanAutoSize = "1"
           Return
         End If
@@ -2536,14 +2536,14 @@ Public Class ZaiGtKanjoshikiShisanhyoOutputEdit
         End If
 
         If uSumLenL <= uSumLenR Then
-          amirideRow = uSumLenR
+          largerRowCount = uSumLenR
         Else
-          amirideRow = uSumLenL
+          largerRowCount = uSumLenL
         End If
 
         ' The upper bound comes from maxRowMSoneki, the row count under the 0.09 in shorter
         ' middle-spacing header.
-        If Me.maxRowL <= amirideRow AndAlso amirideRow <= Me.maxRowMSoneki - 1 Then
+        If Me.maxRowL <= largerRowCount AndAlso largerRowCount <= Me.maxRowMSoneki - 1 Then
           gyokanJidoMiddleSize = True
           gyokanAutoSize = "2"
           Return
