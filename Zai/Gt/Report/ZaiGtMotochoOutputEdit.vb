@@ -91,9 +91,9 @@ Public Class ZaiGtMotochoOutputEdit
         End If
 
         Dim layer As String
-        ' dendong adds layer N only on the MiseiKojiKamokuCode page. It is cleared when N is
+        ' miseiKojiLayer adds layer N only on the MiseiKojiKamokuCode page. It is cleared when N is
         ' already in the layer, or when project management is off.
-        Dim dendong As String = ",N"
+        Dim miseiKojiLayer As String = ",N"
         Dim layername() As String = New String() {"TradeMake"}
         Dim offsetVerticalValue As Double = 11
 
@@ -126,7 +126,7 @@ Public Class ZaiGtMotochoOutputEdit
                 If reportData.BumonKanriShiyoKbn OrElse reportData.ProjectKanriShiyoKbn Then
                     layer += ",N"
 
-                    dendong = ""
+                    miseiKojiLayer = ""
                 End If
             End If
         Else
@@ -136,7 +136,7 @@ Public Class ZaiGtMotochoOutputEdit
                 If reportData.BumonKanriShiyoKbn OrElse reportData.ProjectKanriShiyoKbn Then
                     layer += ",N"
 
-                    dendong = ""
+                    miseiKojiLayer = ""
                 End If
             End If
         End If
@@ -152,7 +152,7 @@ Public Class ZaiGtMotochoOutputEdit
 
         '工事非表示する時
         If reportData.ProjectKanriShiyoKbn = False Then
-            dendong = ""
+            miseiKojiLayer = ""
         End If
 
         'GcReport001-41 訂正依頼No.18対応 詳細非表示
@@ -292,10 +292,10 @@ Public Class ZaiGtMotochoOutputEdit
                             indexLayer = ",K"
                         End If
                     End If
-                    ' The MiseiKojiKamokuCode page adds dendong and labels the column "前残"
+                    ' The MiseiKojiKamokuCode page adds miseiKojiLayer and labels the column "前残"
                     ' instead of "部門".
                     If reportData.MiseiKojiKamokuCode = data.KamokuCode Then
-                        report.LayerSet(layer & dendong & indexLayer)
+                        report.LayerSet(layer & miseiKojiLayer & indexLayer)
                         report.Text("BumonLabel1", "前残")
                         report.Text("BumonLabel2", "前残")
                     Else
