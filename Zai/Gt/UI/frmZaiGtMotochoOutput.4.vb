@@ -64,7 +64,7 @@ Partial Public Class frmZaiGtMotochoOutput
                 Dim searchData As New ZaiGtSearchMotochoLogicData
 
                 '何処の画面から呼び出された処理なのか判断するための変数
-                Dim aphPlaceKbn As Integer = 1
+                Dim shoriKbn As Integer = 1
 
                 ' The standard ledger needs no search conditions, so searchData is filled only
                 ' for the search-based ledger.
@@ -121,9 +121,9 @@ Partial Public Class frmZaiGtMotochoOutput
                     '自科目補助部門番号の設定
                     '画面呼び出し区分の設定
                     If searchData.JiBumonCode <> String.Empty Then
-                        aphPlaceKbn = 3
+                        shoriKbn = 3
                     ElseIf searchData.JiHojoCode <> String.Empty Then
-                        aphPlaceKbn = 2
+                        shoriKbn = 2
                     End If
 
                     '伝票日付FROM
@@ -421,7 +421,7 @@ Partial Public Class frmZaiGtMotochoOutput
                         Dim motochoLogic As New ZaiGtMotochoLogicGW
                         ' The standard ledger passes the call-site kind. The search-based call
                         ' has no such argument.
-                        ds = motochoLogic.GetMotochoList(UserContext, aphPlaceKbn, 4, 32, data)
+                        ds = motochoLogic.GetMotochoList(UserContext, shoriKbn, 4, 32, data)
                     Else
                         Dim searchLogic As New ZaiGtSearchMotochoLogicGW
                         ds = searchLogic.GetMotochoList(UserContext, 4, 32, searchData)
@@ -445,14 +445,14 @@ Partial Public Class frmZaiGtMotochoOutput
                     'フォルダー選択でキャンセルをクリックしている時は、Returnする
                     If ExportPath <> String.Empty Then
                         ShowProgress()
-                        CSVOutput(ds, ExportPath, aphPlaceKbn)
+                        CSVOutput(ds, ExportPath, shoriKbn)
                     End If
                 Else
 
                     Dim createLogic As New ZaiGtMotochoOutputCreateLogicGW
                     ' Receives both request objects, one of which is Nothing after the earlier
                     ' choice of path.
-                    Dim motochoOutputResult As ZaiGtMotochoOutputResultData = createLogic.CreateReportData(UserContext, aphPlaceKbn, data, searchData)
+                    Dim motochoOutputResult As ZaiGtMotochoOutputResultData = createLogic.CreateReportData(UserContext, shoriKbn, data, searchData)
                     '片面/自動両面の設定は、帳票エンジン用クラスにセットする
                     If Me.optAutoDuplex.Checked Then
                         motochoOutputResult.isDuplex = True
