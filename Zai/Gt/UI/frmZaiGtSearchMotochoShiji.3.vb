@@ -405,15 +405,15 @@ Partial Public Class frmZaiGtSearchMotochoShiji
         Else
             ' Every item except index 0 must have the form "prefix:name". The name after the first
             ' colon is kept whole. For example, "*:A" stores "*", and "1:B" stores "B".
-            Dim kencnk As String() = Me.cmbTokurei.SelectedItem.Content.ToString().Split(New Char() {":"c}, 2)
+            Dim tokureiParts As String() = Me.cmbTokurei.SelectedItem.Content.ToString().Split(New Char() {":"c}, 2)
 
-            Select Case kencnk(0)
+            Select Case tokureiParts(0)
                 Case Space(1), "*"
 
-                    Me.SearchMotochoShijiHolder.TokureiName = kencnk(0)
+                    Me.SearchMotochoShijiHolder.TokureiName = tokureiParts(0)
                 Case Else
 
-                    Me.SearchMotochoShijiHolder.TokureiName = kencnk(1)
+                    Me.SearchMotochoShijiHolder.TokureiName = tokureiParts(1)
 
             End Select
 
