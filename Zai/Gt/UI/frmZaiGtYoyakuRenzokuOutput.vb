@@ -319,14 +319,14 @@ Public Class frmZaiGtYoyakuRenzokuOutput
             Dim hokokuShiwakeKbn As Integer
             Dim kanjoTaniKbn As Integer
             Dim hokokuA4TaniKbn As Integer
-            Dim todo As Integer
+            Dim tsukiFrom As Integer
             Dim tsukiTo As Integer
             Dim kessanShiwakeKbn As Integer
             Dim bufKessanShiwakeKbn As Integer
 
             ' Both bounds come from the same month, so every report below is built for a
             ' single month: from = to.
-            todo = Me.uclMonth.GetTsukisu
+            tsukiFrom = Me.uclMonth.GetTsukisu
             tsukiTo = Me.uclMonth.GetTsukisu
 
             '帳票用:決算仕訳
@@ -364,7 +364,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                         Dim shisanhyoInputData As New ZaiGtShisanhyoInputData
                         shisanhyoInputData.OutputRuiseki = 0
                         shisanhyoInputData.KiKbn = 1
-                        shisanhyoInputData.TsukisuFrom = todo
+                        shisanhyoInputData.TsukisuFrom = tsukiFrom
                         shisanhyoInputData.TsukisuTo = tsukiTo
                         shisanhyoInputData.KessanShiwakeKbn = kessanShiwakeKbn
                         shisanhyoInputData.KingakuTanni = kanjoTaniKbn
@@ -389,7 +389,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                         Dim shisanhyoInputData As New ZaiGtShisanhyoInputData
                         shisanhyoInputData.OutputRuiseki = 0
                         shisanhyoInputData.KiKbn = 1
-                        shisanhyoInputData.TsukisuFrom = todo
+                        shisanhyoInputData.TsukisuFrom = tsukiFrom
                         shisanhyoInputData.TsukisuTo = tsukiTo
                         shisanhyoInputData.KessanShiwakeKbn = kessanShiwakeKbn
                         shisanhyoInputData.KingakuTanni = kanjoTaniKbn
@@ -415,7 +415,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                         Dim shisanhyoInputData As New ZaiGtShisanhyoInputData
                         shisanhyoInputData.OutputRuiseki = 0
                         shisanhyoInputData.KiKbn = 1
-                        shisanhyoInputData.TsukisuFrom = todo
+                        shisanhyoInputData.TsukisuFrom = tsukiFrom
                         shisanhyoInputData.TsukisuTo = tsukiTo
                         shisanhyoInputData.KessanShiwakeKbn = kessanShiwakeKbn
                         shisanhyoInputData.KingakuTanni = kanjoTaniKbn
@@ -444,7 +444,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                         Dim shisanhyoInputData As New ZaiGtShisanhyoInputData
                         shisanhyoInputData.OutputRuiseki = 0
                         shisanhyoInputData.KiKbn = 1
-                        shisanhyoInputData.TsukisuFrom = todo
+                        shisanhyoInputData.TsukisuFrom = tsukiFrom
                         shisanhyoInputData.TsukisuTo = tsukiTo
                         shisanhyoInputData.KessanShiwakeKbn = kessanShiwakeKbn
                         shisanhyoInputData.KingakuTanni = kanjoTaniKbn
@@ -470,7 +470,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                         Dim shisanhyoInputData As New ZaiGtShisanhyoInputData
                         shisanhyoInputData.OutputRuiseki = 0
                         shisanhyoInputData.KiKbn = 1
-                        shisanhyoInputData.TsukisuFrom = todo
+                        shisanhyoInputData.TsukisuFrom = tsukiFrom
                         shisanhyoInputData.TsukisuTo = tsukiTo
                         shisanhyoInputData.KessanShiwakeKbn = kessanShiwakeKbn
                         shisanhyoInputData.KingakuTanni = kanjoTaniKbn
@@ -496,7 +496,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                         Dim shisanhyoInputData As New ZaiGtShisanhyoInputData
                         shisanhyoInputData.OutputRuiseki = 0
                         shisanhyoInputData.KiKbn = 1
-                        shisanhyoInputData.TsukisuFrom = todo
+                        shisanhyoInputData.TsukisuFrom = tsukiFrom
                         shisanhyoInputData.TsukisuTo = tsukiTo
                         shisanhyoInputData.KessanShiwakeKbn = kessanShiwakeKbn
                         shisanhyoInputData.KingakuTanni = kanjoTaniKbn
@@ -522,7 +522,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                         '営業収支表（診療所用）を出力する
 
                         Dim shushihyoOutputData As ZaiGtEigyoShushihyoOutputResultData = New ServiceGateway.ZaiGtEigyoShushihyoOutputCreateLogicGW().CreateReportData(Me.UserContext, _
-                                    1, todo, tsukiTo, _
+                                    1, tsukiFrom, tsukiTo, _
                                     kessanShiwakeKbn, kanjoTaniKbn, 0, 0)
 
                         If shushihyoOutputData.OutputDataFlg Then
@@ -547,7 +547,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                         HakkoTaniKbn = OutputStyle.RengetsuBSPrintYoyakuTanniKbn
                         '月次資料・経営指導月報（前月対比・残高）
                         Dim gtRengetsuTaishakuResultData As ZaiGtRengetsuTaishakuResultData = New ZaiGtRengetsuTaishakuOutputCreateLogicGW().CreateReportData(Me.UserContext, _
-                                     todo, tsukiTo, HakkoSiwakeKbn, HakkoTaniKbn)
+                                     tsukiFrom, tsukiTo, HakkoSiwakeKbn, HakkoTaniKbn)
                         If gtRengetsuTaishakuResultData.OutputDataFlg Then
                             '出力対象データがある場合
                             formDataCheck = True
@@ -559,7 +559,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                     Case "ZaiGtRengetsuSonnekiOutputEditControl"
                         '月次資料の月次損益
                         Dim gtRengetsuSonnekiInputData As New ZaiGtRengetsuSonnekiInputData
-                        gtRengetsuSonnekiInputData.TsukisuFrom = todo
+                        gtRengetsuSonnekiInputData.TsukisuFrom = tsukiFrom
                         gtRengetsuSonnekiInputData.TsukisuTo = tsukiTo
                         ' The consecutive-month P&L uses the RengetsuPL closing-entry and unit
                         ' settings, not the trial-balance ones read into kessanShiwakeKbn and
@@ -583,7 +583,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                         'F9　予算管理（帳票）
                         Dim YosanKanriInputData As New ZaiKaYosanKanriInputData
                         YosanKanriInputData.KiKbn = 1
-                        YosanKanriInputData.TsukiSuFrom = todo
+                        YosanKanriInputData.TsukiSuFrom = tsukiFrom
                         YosanKanriInputData.TsukiSuTo = tsukiTo
 
                         Dim YosanKanriResultData As ZaiKaYosanKanriOutputResultData = New ZaiKaYosanKanriOutputCreateLogicGW().CreateReportData(Me.UserContext, YosanKanriInputData)
@@ -600,7 +600,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                         '予算管理表（フォーム）
                         Dim FormYosanKanriInput As New ZaiKaYosanKanriInputData
                         FormYosanKanriInput.KiKbn = 1
-                        FormYosanKanriInput.TsukiSuFrom = todo
+                        FormYosanKanriInput.TsukiSuFrom = tsukiFrom
                         FormYosanKanriInput.TsukiSuTo = tsukiTo
 
                         Dim FormYosanKanriResultData As ZaiKaYosanKanriFormOutputResultData = New ZaiKaYosanKanriFormOutputCreateLogicGW().CreateReportData(Me.UserContext, FormYosanKanriInput)
@@ -625,7 +625,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                         bufTanniKbn = NullReplace.NInt(OutputStyle.NikiHikakuTaishakuTanniKbn)
 
                         Dim gtNikiHikakuTaishakuResultData As ZaiGtNikiHikakuTaishakuOutputResultData = New ZaiGtNikiHikakuTaishakuOutputCreateLogicGW().CreateReportData(Me.UserContext, _
-                                                todo, tsukiTo, bufKessanShiwakeKbn, _
+                                                tsukiFrom, tsukiTo, bufKessanShiwakeKbn, _
                                                 bufTanniKbn)
                         If gtNikiHikakuTaishakuResultData.OutputDataFlg Then
                             formDataCheck = True
@@ -643,7 +643,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                         bufTanniKbn = NullReplace.NInt(OutputStyle.NikiHikakuSonnekiTanniKbn)
                         '２期比較資料（前期対比）
                         Dim gtNikiHikakuSonnekiResultData As ZaiGtNikiHikakuSonnekiOutputResultData = New ZaiGtNikiHikakuSonnekiOutputCreateLogicGW().CreateReportData(Me.UserContext, _
-                                                todo, tsukiTo, bufKessanShiwakeKbn, bufTanniKbn)
+                                                tsukiFrom, tsukiTo, bufKessanShiwakeKbn, bufTanniKbn)
 
                         If gtNikiHikakuSonnekiResultData.OutputDataFlg Then
                             formDataCheck = True
@@ -656,7 +656,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                         '三期間比較損益
 
                         Dim sankiHikakuSonnnekiinput As New ZaiKsSankiHikakuSonnekiOutputInputData
-                        sankiHikakuSonnnekiinput.TsukisuFrom = todo
+                        sankiHikakuSonnnekiinput.TsukisuFrom = tsukiFrom
                         sankiHikakuSonnnekiinput.TsukisuTo = tsukiTo
 
                         If OutputStyle.SankiPLKessanShiwakeKbn Then
@@ -685,7 +685,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                     Case "ZaiKsGokiTaihiTaishakuOutputEdit"
                         '五期間比較貸借対照表
                         Dim gokiTaihiTaishakuInput As New ZaiKsGokiTaihiInputData
-                        gokiTaihiTaishakuInput.TsukisuFrom = todo
+                        gokiTaihiTaishakuInput.TsukisuFrom = tsukiFrom
                         gokiTaihiTaishakuInput.TsukisuTo = tsukiTo
                         If OutputStyle.GokiBSKessanShiwakeKbn Then
                             gokiTaihiTaishakuInput.KessanShiwakeKbn = 1
@@ -709,7 +709,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                     Case "ZaiKsGokiTaihiSonnekiOutputEdit"
                         '五期間比較損益計算書
                         Dim gokiTaihiSonnekiInput As New ZaiKsGokiTaihiInputData
-                        gokiTaihiSonnekiInput.TsukisuFrom = todo
+                        gokiTaihiSonnekiInput.TsukisuFrom = tsukiFrom
                         gokiTaihiSonnekiInput.TsukisuTo = tsukiTo
                         If OutputStyle.GokiPLKessanShiwakeKbn Then
                             gokiTaihiSonnekiInput.KessanShiwakeKbn = 1
@@ -733,7 +733,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                     Case "ZaiKbRengetsuGenkaiRiekiOutputEdit"
                         '連月限界利益
                         KbYoyakuGetsumatuGenkaiRiekiResultData = New ZaiKbRengetsuGenkaiRiekiOutputCreateLogicGW().CreateReportData(Me.UserContext, _
-                                     todo, tsukiTo)
+                                     tsukiFrom, tsukiTo)
 
                         If KbYoyakuGetsumatuGenkaiRiekiResultData.OutputDataFlg Then
                             formDataCheck = True
@@ -744,7 +744,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                     Case "ZaiKbGokiHikakuGenkaiRiekiOutputEdit"
                         '五期比較限界利益
                         FiveYearComparisonMarginalProfitResultData = New ZaiKbGokiHikakuGenkaiRiekiOutputCreateLogicGW().CreateReportData(Me.UserContext, _
-                                todo, tsukiTo)
+                                tsukiFrom, tsukiTo)
 
                         If FiveYearComparisonMarginalProfitResultData.OutputDataFlg Then
                             formDataCheck = True
@@ -754,7 +754,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
 
                     Case "ZaiKbYoyakuGokiBSPLOutputEdit"
                         '予約五期ＢＳ・ＰＬ
-                        KbYoyakuKoukiBSPLResultData = New ZaiKbYoyakuGokiBSPLOutputCreateLogicGW().CreateReportData(Me.UserContext, todo, tsukiTo)
+                        KbYoyakuKoukiBSPLResultData = New ZaiKbYoyakuGokiBSPLOutputCreateLogicGW().CreateReportData(Me.UserContext, tsukiFrom, tsukiTo)
 
                         If KbYoyakuKoukiBSPLResultData.OutputDataFlg Then
                             formDataCheck = True
@@ -767,11 +767,11 @@ Public Class frmZaiGtYoyakuRenzokuOutput
 
                         '印刷対象
                         If Me.KomonsakiGyoshu = ZaiFw2BasicInfoUtility.GyoshuType.Ippan Then
-                            eigyoNaiyoShirabeResultData = New ZaiKbEigyoNaiyoShirabeOutputCreateLogicGW().CreateReportData(Me.UserContext, todo, tsukiTo)
+                            eigyoNaiyoShirabeResultData = New ZaiKbEigyoNaiyoShirabeOutputCreateLogicGW().CreateReportData(Me.UserContext, tsukiFrom, tsukiTo)
                         ElseIf Me.KomonsakiGyoshu = ZaiFw2BasicInfoUtility.GyoshuType.IGyo Then
-                            eigyoNaiyoShirabeResultData = New ZaiKbIgyoEigyoNaiyoShirabeOutputCreateLogicGW().CreateReportData(Me.UserContext, todo, tsukiTo)
+                            eigyoNaiyoShirabeResultData = New ZaiKbIgyoEigyoNaiyoShirabeOutputCreateLogicGW().CreateReportData(Me.UserContext, tsukiFrom, tsukiTo)
                         ElseIf Me.KomonsakiGyoshu = ZaiFw2BasicInfoUtility.GyoshuType.KensetsuGyo Then
-                            eigyoNaiyoShirabeResultData = New ZaiKbKensetsuEigyoNaiyoShirabeOutputCreateLogicGW().CreateReportData(Me.UserContext, todo, tsukiTo)
+                            eigyoNaiyoShirabeResultData = New ZaiKbKensetsuEigyoNaiyoShirabeOutputCreateLogicGW().CreateReportData(Me.UserContext, tsukiFrom, tsukiTo)
                         End If
 
                         If eigyoNaiyoShirabeResultData.OutputDataFlg Then
@@ -794,10 +794,10 @@ Public Class frmZaiGtYoyakuRenzokuOutput
 
                         If Me.KomonsakiGyoshu = ZaiFw2BasicInfoUtility.GyoshuType.Ippan OrElse Me.KomonsakiGyoshu = ZaiFw2BasicInfoUtility.GyoshuType.KensetsuGyo Then
                             'Ｔ．－ＴＫ全科共通
-                            keieiNaiyoShirabeResultData = New ZaiKbKeieiNaiyoShirabeOutputCreateLogicGW().CreateReportData(Me.UserContext, todo, tsukiTo)
+                            keieiNaiyoShirabeResultData = New ZaiKbKeieiNaiyoShirabeOutputCreateLogicGW().CreateReportData(Me.UserContext, tsukiFrom, tsukiTo)
                         ElseIf Me.KomonsakiGyoshu = ZaiFw2BasicInfoUtility.GyoshuType.IGyo Then
                             'Ｔ．－ＴＫ医科用
-                            keieiNaiyoShirabeResultData = New ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogicGW().CreateReportData(Me.UserContext, todo, tsukiTo)
+                            keieiNaiyoShirabeResultData = New ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogicGW().CreateReportData(Me.UserContext, tsukiFrom, tsukiTo)
                         End If
 
                         If keieiNaiyoShirabeResultData.OutputDataFlg Then
@@ -809,7 +809,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                     Case "ZaiKbRengetsuSonnekihyoOutputEditControl"
                         '連月損益表
                         renGetsu = New ZaiKbRengetsuSonnekihyoOutputCreateLogicGW().CreateReportData(Me.UserContext, _
-                               todo, tsukiTo)
+                               tsukiFrom, tsukiTo)
 
                         If renGetsu.OutputDataFlg Then
                             formDataCheck = True
@@ -828,7 +828,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                             End If
                         End If
 
-                        shikinguriJikokinyuResultData1 = New ZaiKbShikinguriJikokinyu1OutputCreateLogicGW().CreateReportData(Me.UserContext, todo, tsukiTo)
+                        shikinguriJikokinyuResultData1 = New ZaiKbShikinguriJikokinyu1OutputCreateLogicGW().CreateReportData(Me.UserContext, tsukiFrom, tsukiTo)
 
                         If shikinguriJikokinyuResultData1.OutputDataFlg Then
                             formDataCheck = True
@@ -847,7 +847,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                             End If
                         End If
 
-                        shikinguriJikokinyuResultData2 = New ZaiKbShikinguriJikokinyu2OutputCreateLogicGW().CreateReportData(Me.UserContext, todo, tsukiTo)
+                        shikinguriJikokinyuResultData2 = New ZaiKbShikinguriJikokinyu2OutputCreateLogicGW().CreateReportData(Me.UserContext, tsukiFrom, tsukiTo)
 
                         If shikinguriJikokinyuResultData2.OutputDataFlg Then
                             formDataCheck = True
@@ -866,7 +866,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                         End If
                         bufTanniKbn = KeieiShindanTanniKbn
                         KeieiShindanShiryouResultData = New ZaiKbKessanKomokuOutputCreateLogicGW().CreateReportData(Me.UserContext, _
-                                todo, bufKessanShiwakeKbn, bufTanniKbn)
+                                tsukiFrom, bufKessanShiwakeKbn, bufTanniKbn)
 
                         If KeieiShindanShiryouResultData.OutputDataFlg Then
                             formDataCheck = True
@@ -921,7 +921,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                         strKisoDataName = CType(alEditName.ToArray(GetType(String)), String())
 
                         Dim KeieiBunsekiResultData As ZaiKbHyoshiOutputResultData = New ZaiKbKeieiBunsekiOutputCreateLogicGW().CreateReportData(Me.UserContext, _
-                                    todo, tsukiTo, strKisoDataName)
+                                    tsukiFrom, tsukiTo, strKisoDataName)
 
                         If KeieiBunsekiResultData.OutputDataFlg Then
                             '出力対象データがある場合
@@ -982,7 +982,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                         '図表の種類
                         Dim HikakuKoujoDataList As List(Of Framework.UI.GraphImageDataHolder) = Me.GetGraphImageData( _
                                 "frmZaiKb2HikakuSonnekiBunkiten", "ZaiKb2HikakuSonnekiBunkitenData", _
-                                todo, tsukiTo, kessanshiwake, _
+                                tsukiFrom, tsukiTo, kessanshiwake, _
                         {Zai.Kb.Data.ZaiKb2Const.SankiTsukibetsuGraph.UriageDaka})
 
                         '印刷対象としてadd
@@ -996,7 +996,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                         '図表の種類
                         Dim BsPlKoseiList As List(Of Framework.UI.GraphImageDataHolder) = Me.GetGraphImageData( _
                                 "frmZaiKb2BsPlKosei", "ZaiKb2BsPlKoseiData", _
-                                todo, tsukiTo, bsplKessanshiwake, _
+                                tsukiFrom, tsukiTo, bsplKessanshiwake, _
                         {Zai.Kb.Data.ZaiKb2Const.SankiTsukibetsuGraph.UriageDaka})
 
                         '印刷対象としてadd
@@ -1008,7 +1008,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                         '図表の種類
                         Dim SankiBsKoseiList As List(Of Framework.UI.GraphImageDataHolder) = Me.GetGraphImageData( _
                                 "frmZaiKb2SankiHikakuBsKosei", "ZaiKb2SankiHikakuBsKoseiData", _
-                                todo, tsukiTo, OutputStyle.SankiBSKoseizuKessanShiwakeKbn, _
+                                tsukiFrom, tsukiTo, OutputStyle.SankiBSKoseizuKessanShiwakeKbn, _
                         {Zai.Kb.Data.ZaiKb2Const.SankiTsukibetsuGraph.UriageDaka})
 
                         '印刷対象としてadd
@@ -1020,7 +1020,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                         '図表の種類
                         Dim SankiPlKoseiList As List(Of Framework.UI.GraphImageDataHolder) = Me.GetGraphImageData( _
                                 "frmZaiKb2SankiHikakuPlKosei", "ZaiKb2SankiHikakuPlKoseiData", _
-                                todo, tsukiTo, OutputStyle.SankiPLKoseizuKessanShiwakeKbn, _
+                                tsukiFrom, tsukiTo, OutputStyle.SankiPLKoseizuKessanShiwakeKbn, _
                         {Zai.Kb.Data.ZaiKb2Const.SankiTsukibetsuGraph.UriageDaka})
 
                         outputInfos.Add(Me.UserContext, "ZaiKbSankiHikakuPlKoseiOutputEdit", EditData.Busu, ReportSyurui.YoyakuShiryo, Nothing, SankiPlKoseiList)
@@ -1031,7 +1031,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                         '図表の種類
                         Dim GyosekiSuiiList As List(Of Framework.UI.GraphImageDataHolder) = Me.GetGraphImageData( _
                                 "frmZaiKb2GyosekiSuii", "ZaiKb2GyosekiSuiiData", _
-                                todo, tsukiTo, OutputStyle.GyosekiKessanShiwakeKbn, _
+                                tsukiFrom, tsukiTo, OutputStyle.GyosekiKessanShiwakeKbn, _
                         {Zai.Kb.Data.ZaiKb2Const.SankiTsukibetsuGraph.UriageDaka})
 
                         outputInfos.Add(Me.UserContext, "ZaiKbGyosekiSuiiOutputEdit", EditData.Busu, ReportSyurui.YoyakuShiryo, Nothing, GyosekiSuiiList)
@@ -1042,7 +1042,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                         '図表の種類
                         Dim ZchartList As List(Of Framework.UI.GraphImageDataHolder) = Me.GetGraphImageData( _
                                 "frmZaiKb2ZChart", "ZaiKb2ZChartData", _
-                                todo, tsukiTo, OutputStyle.ZchartKessanShiwakeKbn, _
+                                tsukiFrom, tsukiTo, OutputStyle.ZchartKessanShiwakeKbn, _
                         {Zai.Kb.Data.ZaiKb2Const.SankiTsukibetsuGraph.UriageDaka})
 
                         outputInfos.Add(Me.UserContext, "ZaiKbZChartOutputEdit", EditData.Busu, ReportSyurui.YoyakuShiryo, Nothing, ZchartList)
@@ -1096,7 +1096,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                             '図表の種類
                             Dim graphDataListList As List(Of Framework.UI.GraphImageDataHolder) = Me.GetGraphImageData( _
                                     "frmZaiKb2SankiTsukibetsu", "ZaiKb2SankiTsukibetsuData", _
-                                    todo, tsukiTo, _
+                                    tsukiFrom, tsukiTo, _
                                     kessanshiwake, tmpGraphKinds)
 
                             outputInfos.Add(Me.UserContext, "ZaiKbSankiTsukibetsuOutputEdit", EditData.Busu, ReportSyurui.YoyakuShiryo, Nothing, graphDataListList)
@@ -1110,7 +1110,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
                         '図表の種類
                         Dim UriageRiekiList As List(Of Framework.UI.GraphImageDataHolder) = Me.GetGraphImageData( _
                                 "frmZaiKb2GokiUriageRiekiKankei", "ZaiKb2GokiUriageRiekiKankeiData", _
-                                todo, tsukiTo, _
+                                tsukiFrom, tsukiTo, _
                                 gokikessanShiwakeKbn, _
                         {Zai.Kb.Data.ZaiKb2Const.SankiTsukibetsuGraph.UriageDaka})
 
@@ -1340,9 +1340,9 @@ Public Class frmZaiGtYoyakuRenzokuOutput
 
         ' GetTsukisu returns -1 when no usable month is entered. The list is then cleared and
         ' disabled.
-        Dim todo As Integer = Me.uclMonth.GetTsukisu()
+        Dim tsukisu As Integer = Me.uclMonth.GetTsukisu()
 
-        If todo = -1 Then
+        If tsukisu = -1 Then
             ' 明示的に設定しないと２回目以降ガイドキー押下でおかしくなる
             Me.ReportListSheet.MaxRows = 0
             Me.ReportListSheet.Enabled = False
@@ -1375,7 +1375,7 @@ Public Class frmZaiGtYoyakuRenzokuOutput
             rowYoyaku = rowView.Row
             ' The copy count comes from the NumberOfCopy column for the chosen month. A month
             ' outside 1 to 13 gives 0, which drops the row.
-            yoyakuBusu = GetPrintYoyakuBusu(rowYoyaku, todo)
+            yoyakuBusu = GetPrintYoyakuBusu(rowYoyaku, tsukisu)
             If (0 < yoyakuBusu) Then
 
                 '取得した部数が0件を超えていたら、試算表を出力予定の一覧に追加
