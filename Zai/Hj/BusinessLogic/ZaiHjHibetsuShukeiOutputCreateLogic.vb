@@ -312,7 +312,7 @@ Public Class ZaiHjHibetsuShukeiOutputCreateLogic
     Private Sub NaibuTableHibetuKotei(ByVal userContext As UserContextData, ByVal jigyoNendoRow As Integer, ByVal jigyoNendoData() As ZaiFw6JigyoNendoData)
 
         Dim dateConverter As DateUtil
-        Dim namedate As String
+        Dim filter As String
 
         Dim hibetsuKoteiRow As CZaiHibetsuShukeiKoteiData.C_ZaiHibetsuShukeiKoteiRow
         hibetsuKoteiRow = m_HibetsuKoteiData.C_ZaiHibetsuShukeiKotei.NewC_ZaiHibetsuShukeiKoteiRow()
@@ -345,12 +345,12 @@ Public Class ZaiHjHibetsuShukeiOutputCreateLogic
         hibetsuKoteiRow.FromJigyoNendoDay = japaneseEraFw6.Day
 
         ' 出力年月
-        namedate = "Tsukisu = " & m_HibetsuShukeiInputData.Tsukisu.ToString
-        namedate = namedate & " AND KiKbn = " & m_HibetsuShukeiInputData.KiKbn
+        filter = "Tsukisu = " & m_HibetsuShukeiInputData.Tsukisu.ToString
+        filter = filter & " AND KiKbn = " & m_HibetsuShukeiInputData.KiKbn
         ' CreateReportData has already thrown unless a row matches this Tsukisu and KiKbn, so the
         ' array is not empty. The last match supplies the output year and month.
         Dim rows() As CZaiTsukisuData.C_ZaiTsukisuRow = _
-        CType(m_TsukisuData.C_ZaiTsukisu.Select(namedate), CZaiTsukisuData.C_ZaiTsukisuRow())
+        CType(m_TsukisuData.C_ZaiTsukisu.Select(filter), CZaiTsukisuData.C_ZaiTsukisuRow())
         Dim CountRow As Integer = rows.Length - 1
         japaneseEraFw6 = dateConverter.ToJapaneseEra(rows(CountRow).KikanTo)
         hibetsuKoteiRow.OutputGengo = japaneseEraFw6.Era
@@ -552,13 +552,13 @@ Public Class ZaiHjHibetsuShukeiOutputCreateLogic
 
         Dim ds As Jalnorex.Ixvorio.Zai.Fw.Data.VZaiShiwakeDenpyoData = CType(m_ShiwakeDenpyouDs, Jalnorex.Ixvorio.Zai.Fw.Data.VZaiShiwakeDenpyoData)
 
-        Dim redepositKbnHibetsu As Boolean      '直払区分フラグ
-        redepositKbnHibetsu = False
+        Dim directDebitFlag As Boolean      '直払区分フラグ
+        directDebitFlag = False
 
         ' M_ZaiBasicInfo must hold at least one row. Tax amounts go to the suspense tax accounts
         ' only when DirectDebitKbn is "1" and the line is not exempt.
         If m_BasicInfoData.M_ZaiBasicInfo(0).DirectDebitKbn = "1" Then
-            redepositKbnHibetsu = True
+            directDebitFlag = True
         End If
 
         For Each denpyoDate As Jalnorex.Ixvorio.Zai.Fw.Data.VZaiShiwakeDenpyoData.V_ZaiShiwakeDenpyoRow In ds.V_ZaiShiwakeDenpyo.Rows
@@ -593,7 +593,7 @@ Public Class ZaiHjHibetsuShukeiOutputCreateLogic
             If Not denpyoDate.IsMenzei Then
 
                 ' if (基本情報.直払区分 = "1"(はい))
-                If redepositKbnHibetsu Then
+                If directDebitFlag Then
 
                     ' 仮受消費税
                     filter = tempFilter + String.Format("AND KamokuNaibuID = {0}", _
@@ -827,12 +827,12 @@ Public Class ZaiHjHibetsuShukeiOutputCreateLogic
                 shoukeiHasseigaku = 0
                 shoukeiZandaka = 0
 
-                Dim NatuZandaki As Date = m_TsukisuData.C_ZaiTsukisu(m_TukisuCount).KikanFrom.AddDays(ax)
+                Dim todayDate As Date = m_TsukisuData.C_ZaiTsukisu(m_TukisuCount).KikanFrom.AddDays(ax)
 
-                Dim JigyouLine As CZaiHibetsuZandakaData.C_ZaiHibetsuZandakaRow() = CType(m_HibetsuZandakaData.C_ZaiHibetsuZandaka.Select("GyoKbn = 1 AND Nen = '" & NatuZandaki.Year & "' AND Tsuki = '" & NatuZandaki.Month & "' AND Hi = '" & NatuZandaki.Day & "'"), CZaiHibetsuZandakaData.C_ZaiHibetsuZandakaRow())
-                todayNen = NatuZandaki.Year
-                todayTsuki = NatuZandaki.Month
-                todayHi = NatuZandaki.Day
+                Dim JigyouLine As CZaiHibetsuZandakaData.C_ZaiHibetsuZandakaRow() = CType(m_HibetsuZandakaData.C_ZaiHibetsuZandaka.Select("GyoKbn = 1 AND Nen = '" & todayDate.Year & "' AND Tsuki = '" & todayDate.Month & "' AND Hi = '" & todayDate.Day & "'"), CZaiHibetsuZandakaData.C_ZaiHibetsuZandakaRow())
+                todayNen = todayDate.Year
+                todayTsuki = todayDate.Month
+                todayHi = todayDate.Day
 
                 For tm As Integer = 0 To JigyouLine.Length - 1
                     '日別の合計を取得
