@@ -126,8 +126,8 @@ Public Class ZaiHjNenkanShukeiOutputCreateLogic
         Dim yosoShikibetsuRows() As ZaiYosoShikibetsuData.M_ZaiYosoShikibetsuRow
         Dim kanjoKamokuRows() As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow
 
-        Dim hvaShohizeiKamokuRow As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow = Nothing
-        Dim karihrShohizeiKamokuRow As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow = Nothing
+        Dim kariukeShohizeiKamokuRow As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow = Nothing
+        Dim karibaraiShohizeiKamokuRow As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow = Nothing
         ' These rows stay Nothing when no element row or account matches the tax receivable or tax
         ' payable identifiers. They are read below, when set, whenever DirectDebitKbn is "1".
         yosoShikibetsuRows = CType(zaiYosoShikibetsu.M_ZaiYosoShikibetsu.Select("KamokuKbn = '0' AND YosoShikibetsuID = 'KariukeShohizei'"), _
@@ -137,7 +137,7 @@ Public Class ZaiHjNenkanShukeiOutputCreateLogic
             kanjoKamokuRows = CType(zaiKanjoKamokuData.M_ZaiKanjoKamoku.Select("YosoKbn='" & yosoShikibetsuRows(0).YosoKbn & "'"), _
                                 ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow())
             If 0 < kanjoKamokuRows.Length Then
-                hvaShohizeiKamokuRow = kanjoKamokuRows(0)
+                kariukeShohizeiKamokuRow = kanjoKamokuRows(0)
             End If
         End If
         yosoShikibetsuRows = CType(zaiYosoShikibetsu.M_ZaiYosoShikibetsu.Select("KamokuKbn = '0' AND YosoShikibetsuID = 'KaribaraiShohizei'"), _
@@ -146,7 +146,7 @@ Public Class ZaiHjNenkanShukeiOutputCreateLogic
             kanjoKamokuRows = CType(zaiKanjoKamokuData.M_ZaiKanjoKamoku.Select("YosoKbn='" & yosoShikibetsuRows(0).YosoKbn & "'"), _
                                 ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow())
             If 0 < kanjoKamokuRows.Length Then
-                karihrShohizeiKamokuRow = kanjoKamokuRows(0)
+                karibaraiShohizeiKamokuRow = kanjoKamokuRows(0)
             End If
         End If
         '#932 2012/05/10 MOD　END
@@ -492,9 +492,9 @@ Public Class ZaiHjNenkanShukeiOutputCreateLogic
                 If row.IsMenzei = False Then
                     'ダイレクト振込の場合
                     If zaiBasicDs.M_ZaiBasicInfo(0).DirectDebitKbn = "1" Then
-                        If hvaShohizeiKamokuRow IsNot Nothing AndAlso IsCodeRange(hvaShohizeiKamokuRow.KamokuCode, String.Empty, hvaShohizeiKamokuRow.HojoShiyoKbn, nenkanShukeiInputData) Then
-                            iSeifu = If(hvaShohizeiKamokuRow.TotalSeifuKbn.Equals("P"), 1, -1)
-                            If hvaShohizeiKamokuRow.KariKashiKbn.Equals("0") Then
+                        If kariukeShohizeiKamokuRow IsNot Nothing AndAlso IsCodeRange(kariukeShohizeiKamokuRow.KamokuCode, String.Empty, kariukeShohizeiKamokuRow.HojoShiyoKbn, nenkanShukeiInputData) Then
+                            iSeifu = If(kariukeShohizeiKamokuRow.TotalSeifuKbn.Equals("P"), 1, -1)
+                            If kariukeShohizeiKamokuRow.KariKashiKbn.Equals("0") Then
                                 iKariKingaku = iKariKingaku + (row.KariKariUkeShohizei * iSeifu)
                                 iKashiKingaku = iKashiKingaku + (row.KashiKariUkeShohizei * -1 * iSeifu)
                             Else
@@ -502,9 +502,9 @@ Public Class ZaiHjNenkanShukeiOutputCreateLogic
                                 iKashiKingaku = iKashiKingaku + (row.KashiKariUkeShohizei * iSeifu)
                             End If
                         End If
-                        If karihrShohizeiKamokuRow IsNot Nothing AndAlso IsCodeRange(karihrShohizeiKamokuRow.KamokuCode, String.Empty, karihrShohizeiKamokuRow.HojoShiyoKbn, nenkanShukeiInputData) Then
-                            iSeifu = If(karihrShohizeiKamokuRow.TotalSeifuKbn.Equals("P"), 1, -1)
-                            If karihrShohizeiKamokuRow.KariKashiKbn.Equals("0") Then
+                        If karibaraiShohizeiKamokuRow IsNot Nothing AndAlso IsCodeRange(karibaraiShohizeiKamokuRow.KamokuCode, String.Empty, karibaraiShohizeiKamokuRow.HojoShiyoKbn, nenkanShukeiInputData) Then
+                            iSeifu = If(karibaraiShohizeiKamokuRow.TotalSeifuKbn.Equals("P"), 1, -1)
+                            If karibaraiShohizeiKamokuRow.KariKashiKbn.Equals("0") Then
                                 iKariKingaku = iKariKingaku + (row.KariKariBaraiShohizei * iSeifu)
                                 iKashiKingaku = iKashiKingaku + (row.KashiKariBaraiShohizei * -1 * iSeifu)
                             Else
