@@ -141,8 +141,8 @@ Partial Public Class frmZaiHjHibetsuShukeiOutput
     ''' </summary>
     Private Sub GetListControls()
         Dim renban As Integer
-        Dim DupulicatedK3Data As CZaiShiteiKamokuCodeData.C_ZaiShiteiKamokuCodeRow
-        Dim DupulicatedHojoK3Data As CZaiShiteiKamokuCodeData.C_ZaiShiteiKamokuCodeRow
+        Dim shiteiKanjoKamokuCodeRow As CZaiShiteiKamokuCodeData.C_ZaiShiteiKamokuCodeRow
+        Dim shiteiHojoKamokuCodeRow As CZaiShiteiKamokuCodeData.C_ZaiShiteiKamokuCodeRow
         Dim WkKanjoKamokuCodeData As New CZaiShiteiKamokuCodeData
 
         ' The list is cleared so that no codes from an earlier run or from the other mode remain.
@@ -157,13 +157,13 @@ Partial Public Class frmZaiHjHibetsuShukeiOutput
                         ' Kanjo codes are stored as Integer, matching the Integer comparison in
                         ' CheckOutputKamoku0.
                         m_JogaiIntList.Add(CInt(m_KamokuId.Text))
-                        DupulicatedK3Data = WkKanjoKamokuCodeData.C_ZaiShiteiKamokuCode.NewC_ZaiShiteiKamokuCodeRow
-                        DupulicatedK3Data.KamokuCode = m_KamokuId.Text
+                        shiteiKanjoKamokuCodeRow = WkKanjoKamokuCodeData.C_ZaiShiteiKamokuCode.NewC_ZaiShiteiKamokuCodeRow
+                        shiteiKanjoKamokuCodeRow.KamokuCode = m_KamokuId.Text
                         ' renban starts at the Integer default 0 and advances only for enabled,
                         ' non-empty editors, so the numbers run 0, 1, 2… with no gaps, in control
                         ' order.
-                        DupulicatedK3Data.Renban = renban
-                        WkKanjoKamokuCodeData.C_ZaiShiteiKamokuCode.AddC_ZaiShiteiKamokuCodeRow(DupulicatedK3Data)
+                        shiteiKanjoKamokuCodeRow.Renban = renban
+                        WkKanjoKamokuCodeData.C_ZaiShiteiKamokuCode.AddC_ZaiShiteiKamokuCodeRow(shiteiKanjoKamokuCodeRow)
                         renban = renban + 1
                     End If
                 End If
@@ -176,10 +176,10 @@ Partial Public Class frmZaiHjHibetsuShukeiOutput
                         ' Hojo codes are stored as String, matching the string comparison in
                         ' CheckOutputKamoku0_1.
                         m_JogaiIntList.Add(m_HojoId.Text)
-                        DupulicatedHojoK3Data = WkKanjoKamokuCodeData.C_ZaiShiteiKamokuCode.NewC_ZaiShiteiKamokuCodeRow
-                        DupulicatedHojoK3Data.KamokuCode = m_HojoId.Text
-                        DupulicatedHojoK3Data.Renban = renban
-                        WkKanjoKamokuCodeData.C_ZaiShiteiKamokuCode.AddC_ZaiShiteiKamokuCodeRow(DupulicatedHojoK3Data)
+                        shiteiHojoKamokuCodeRow = WkKanjoKamokuCodeData.C_ZaiShiteiKamokuCode.NewC_ZaiShiteiKamokuCodeRow
+                        shiteiHojoKamokuCodeRow.KamokuCode = m_HojoId.Text
+                        shiteiHojoKamokuCodeRow.Renban = renban
+                        WkKanjoKamokuCodeData.C_ZaiShiteiKamokuCode.AddC_ZaiShiteiKamokuCodeRow(shiteiHojoKamokuCodeRow)
                         renban = renban + 1
                     End If
                 End If
