@@ -416,14 +416,14 @@ Public Class frmZaiHjNenkanShukeiOutput
     End Function
     Private Function CheckFromHojoEmpty() As Boolean
         ' 補助科目
-        Dim ercode1 As String = uclFromKamokuCode.HojoCode
-        Dim ercode2 As String = uclToKamokuCode.HojoCode
+        Dim hojocode1 As String = uclFromKamokuCode.HojoCode
+        Dim hojocode2 As String = uclToKamokuCode.HojoCode
 
         ' For the same account, an empty from-sub-account with a filled to-sub-account is
         ' rejected; CheckToHojoEmpty rejects the reverse, so mixed empty and filled never reach
         ' the order check.
         If uclFromKamokuCode.KamokuCode.Equals(uclToKamokuCode.KamokuCode) Then
-            If ercode1.Length = 0 AndAlso 0 < ercode2.Length Then
+            If hojocode1.Length = 0 AndAlso 0 < hojocode2.Length Then
                 UIUtil.ShowMessage(Me.UserContext, ErrHojoCode, "", "", "", "", "", "")
                 uclFromKamokuCode.SetError()
                 uclFromKamokuCode.Focus()
@@ -435,11 +435,11 @@ Public Class frmZaiHjNenkanShukeiOutput
     Private Function CheckToHojoEmpty() As Boolean
 
         ' 補助科目
-        Dim ercode1 As String = uclFromKamokuCode.HojoCode
-        Dim ercode2 As String = uclToKamokuCode.HojoCode
+        Dim hojocode1 As String = uclFromKamokuCode.HojoCode
+        Dim hojocode2 As String = uclToKamokuCode.HojoCode
 
         If uclFromKamokuCode.KamokuCode.Equals(uclToKamokuCode.KamokuCode) Then
-            If ercode2.Length = 0 AndAlso 0 < ercode1.Length Then
+            If hojocode2.Length = 0 AndAlso 0 < hojocode1.Length Then
                 UIUtil.ShowMessage(Me.UserContext, ErrHojoCode, "", "", "", "", "", "")
                 uclToKamokuCode.SetError()
                 uclToKamokuCode.Focus()
