@@ -117,12 +117,12 @@ Public Class frmZaiHjShukeiOutput
             ShowProgress()
 
             'データ取得
-            Dim tsukishuButsuGW As New ZaiHjShukeiOutputCreateLogicGW
+            Dim shukeiOutputGW As New ZaiHjShukeiOutputCreateLogicGW
             Dim OutputData As New ZaiHjShukeiOutputResultData
 
             ' The range codes are passed in every mode. m_* values and m_ShiteiKamokuData were set
             ' by IsValidInputData just above.
-            OutputData = tsukishuButsuGW.CreateReportData(UserContext, m_KiKbn, uclOutputMonth.GetTsukisu, m_KessanShiwake, _
+            OutputData = shukeiOutputGW.CreateReportData(UserContext, m_KiKbn, uclOutputMonth.GetTsukisu, m_KessanShiwake, _
                                                                         m_KingakuTani, m_ZankamokuKbn, m_OutputKamokuKbn, _
                                                                         uclFromKamokuCode.Text, uclToKamokuCode.Text, m_ShiteiKamokuData)
 
