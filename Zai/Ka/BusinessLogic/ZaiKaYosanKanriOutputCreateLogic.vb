@@ -330,9 +330,9 @@ Partial Public Class ZaiKaYosanKanriOutputCreateLogic
                 End If
 
 
-                Dim notekiView As New DataView
+                Dim zenshaNinzuView As New DataView
 
-                notekiView = m_ZenshaNinzuData.M_ZaiZenshaNinzu.DefaultView
+                zenshaNinzuView = m_ZenshaNinzuData.M_ZaiZenshaNinzu.DefaultView
 
                 ' A local declared inside a VB loop keeps its value across iterations, so it must
                 ' be set back to zero before each month's sum.
