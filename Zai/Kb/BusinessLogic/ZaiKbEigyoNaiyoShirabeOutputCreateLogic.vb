@@ -468,7 +468,7 @@ Public Class ZaiKbEigyoNaiyoShirabeOutputCreateLogic
         Dim kamokuPrimaryKeyString As String '検索用キー
         Dim gokeiPrimaryKeyString As String '検索用キー
         Dim useTable As DataTable
-        Dim haseitsukisu As String
+        Dim kiFilterStr As String
         Dim zandakaKbnKbn As String  '科目、合計科目残高データ区分
         Dim kanjoKamokuDs As ZaiKanjoKamokuData '勘定科目データ
         Dim gokeiKamokuDs As ZaiGokeiKamokuData '合計科目データ
@@ -773,22 +773,22 @@ Public Class ZaiKbEigyoNaiyoShirabeOutputCreateLogic
                 useRow("kiKbn") = kiKbn
                 ' Filter prefix such as "KiKbn = 2 AND ", which keeps the three periods apart
                 ' in the sums.
-                haseitsukisu = String.Format("KiKbn = {0} AND ", kiKbn)
+                kiFilterStr = String.Format("KiKbn = {0} AND ", kiKbn)
 
                 '各項目の設定
-                useRow("KishuZandaka") = NullReplace.NDec(batchTable.Compute("Sum(KishuZandaka)", haseitsukisu & "TotalSeifuKbn = 'P'")) - _
-                                         NullReplace.NDec(batchTable.Compute("Sum(KishuZandaka)", haseitsukisu & "TotalSeifuKbn = 'M'"))
+                useRow("KishuZandaka") = NullReplace.NDec(batchTable.Compute("Sum(KishuZandaka)", kiFilterStr & "TotalSeifuKbn = 'P'")) - _
+                                         NullReplace.NDec(batchTable.Compute("Sum(KishuZandaka)", kiFilterStr & "TotalSeifuKbn = 'M'"))
 
                 ' Collapses the imported rows to one row per period, 'P' sums minus 'M' sums
                 ' for the same KiKbn. No KessanNashi suffix is applied because the imported
                 ' columns already hold the values chosen above.
                 For ctr As Integer = 1 To 13
                     useRow("HasseiGaku" & ctr) = _
-                        NullReplace.NDec(batchTable.Compute("Sum(HasseiGaku" & ctr & ")", haseitsukisu & "TotalSeifuKbn = 'P'")) - _
-                        NullReplace.NDec(batchTable.Compute("Sum(HasseiGaku" & ctr & ")", haseitsukisu & "TotalSeifuKbn = 'M'"))
+                        NullReplace.NDec(batchTable.Compute("Sum(HasseiGaku" & ctr & ")", kiFilterStr & "TotalSeifuKbn = 'P'")) - _
+                        NullReplace.NDec(batchTable.Compute("Sum(HasseiGaku" & ctr & ")", kiFilterStr & "TotalSeifuKbn = 'M'"))
                     useRow("Zandaka" & ctr) = _
-                        NullReplace.NDec(batchTable.Compute("Sum(Zandaka" & ctr & ")", haseitsukisu & "TotalSeifuKbn = 'P'")) - _
-                        NullReplace.NDec(batchTable.Compute("Sum(Zandaka" & ctr & ")", haseitsukisu & "TotalSeifuKbn = 'M'"))
+                        NullReplace.NDec(batchTable.Compute("Sum(Zandaka" & ctr & ")", kiFilterStr & "TotalSeifuKbn = 'P'")) - _
+                        NullReplace.NDec(batchTable.Compute("Sum(Zandaka" & ctr & ")", kiFilterStr & "TotalSeifuKbn = 'M'"))
                 Next
 
                 useTable.Rows.Add(useRow)
