@@ -417,8 +417,8 @@ Public Class ZaiKbGokiHikakuGenkaiRiekiOutputCreateLogic
     ''' <param name="tsukisu">月数</param>
     ''' <remarks></remarks>
     Private Sub GetKoseihiJunUriage(ByVal tsukisu As Integer)
-        Dim kamokuDataRowKyoryu3kimae As Zai.Fw2.Data.CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow()
-        Dim kamokuDataRowKyoryu4kimae As Zai.Fw2.Data.CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow()
+        Dim kamokuDataRow3kimae As Zai.Fw2.Data.CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow()
+        Dim kamokuDataRow4kimae As Zai.Fw2.Data.CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow()
         Dim kamokuDataRowToki As Zai.Fw2.Data.CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow()
         Dim kamokuDataRowZenki As Zai.Fw2.Data.CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow()
         Dim kamokuDataRowZenzenki As Zai.Fw2.Data.CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow()
@@ -443,14 +443,14 @@ Public Class ZaiKbGokiHikakuGenkaiRiekiOutputCreateLogic
         koseihiJunUriageZenzenki = koseihiJunUriage
         koseihiJunUriage = 0
 
-        kamokuDataRowKyoryu3kimae = GetGokeiKamokuZandakaDataRow(4)
-        koseihiJunUriage = GetKouseihiData(tsukisu, kamokuDataRowKyoryu3kimae, 4)
+        kamokuDataRow3kimae = GetGokeiKamokuZandakaDataRow(4)
+        koseihiJunUriage = GetKouseihiData(tsukisu, kamokuDataRow3kimae, 4)
         koseihiJunUriage3kimae = koseihiJunUriage
         koseihiJunUriage = 0
 
 
-        kamokuDataRowKyoryu4kimae = GetGokeiKamokuZandakaDataRow(5)
-        koseihiJunUriage = GetKouseihiData(tsukisu, kamokuDataRowKyoryu4kimae, 5)
+        kamokuDataRow4kimae = GetGokeiKamokuZandakaDataRow(5)
+        koseihiJunUriage = GetKouseihiData(tsukisu, kamokuDataRow4kimae, 5)
         koseihiJunUriage4kimae = koseihiJunUriage
     End Sub
 
@@ -622,11 +622,11 @@ Public Class ZaiKbGokiHikakuGenkaiRiekiOutputCreateLogic
         Dim maisaiCount As Integer = 1                              '明細の行を取るカウント
         Dim chohyoOrderExDataRow() As DataRow
         Dim chohyoOrderExDataRowMin() As Zai.Fw.Data.VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow
-        Dim kamokuZandakaZandakaAndKoteihiDataKyoryuToki() As Zai.Fw2.Data.CZaiKamokuZandakaAndKoteihiData.C_ZaiKamokuZandakaAndKoteihiRow
-        Dim kamokuZandakaZandakaAndKoteihiDataKyoryuZenki() As Zai.Fw2.Data.CZaiKamokuZandakaAndKoteihiData.C_ZaiKamokuZandakaAndKoteihiRow
-        Dim kamokuZandakaZandakaAndKoteihiDataKyoryuZenzenki() As Zai.Fw2.Data.CZaiKamokuZandakaAndKoteihiData.C_ZaiKamokuZandakaAndKoteihiRow
-        Dim kamokuZandakaZandakaAndKoteihiDataKyoryu3kimae() As Zai.Fw2.Data.CZaiKamokuZandakaAndKoteihiData.C_ZaiKamokuZandakaAndKoteihiRow
-        Dim kamokuZandakaZandakaAndKoteihiDataKyoryu4kimae() As Zai.Fw2.Data.CZaiKamokuZandakaAndKoteihiData.C_ZaiKamokuZandakaAndKoteihiRow
+        Dim kamokuZandakaZandakaAndKoteihiDataToki() As Zai.Fw2.Data.CZaiKamokuZandakaAndKoteihiData.C_ZaiKamokuZandakaAndKoteihiRow
+        Dim kamokuZandakaZandakaAndKoteihiDataZenki() As Zai.Fw2.Data.CZaiKamokuZandakaAndKoteihiData.C_ZaiKamokuZandakaAndKoteihiRow
+        Dim kamokuZandakaZandakaAndKoteihiDataZenzenki() As Zai.Fw2.Data.CZaiKamokuZandakaAndKoteihiData.C_ZaiKamokuZandakaAndKoteihiRow
+        Dim kamokuZandakaZandakaAndKoteihiData3kimae() As Zai.Fw2.Data.CZaiKamokuZandakaAndKoteihiData.C_ZaiKamokuZandakaAndKoteihiRow
+        Dim kamokuZandakaZandakaAndKoteihiData4kimae() As Zai.Fw2.Data.CZaiKamokuZandakaAndKoteihiData.C_ZaiKamokuZandakaAndKoteihiRow
 
         Dim kamokuZandakaDataToki() As Zai.Fw2.Data.CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow
         Dim kamokuZandakaDataZenki() As Zai.Fw2.Data.CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow
@@ -661,34 +661,34 @@ Public Class ZaiKbGokiHikakuGenkaiRiekiOutputCreateLogic
                     ' Each period is looked up by the account's KamokuNaibuID. For every
                     ' column with dataUmu 1, the matching period must have a row, because
                     ' element (0) is read without a length check.
-                    kamokuZandakaZandakaAndKoteihiDataKyoryuToki = Me.kamokuZandakaAndKoteihiTokiData.C_ZaiKamokuZandakaAndKoteihi.Select(String.Format("KamokuNaibuID = {0}", _
+                    kamokuZandakaZandakaAndKoteihiDataToki = Me.kamokuZandakaAndKoteihiTokiData.C_ZaiKamokuZandakaAndKoteihi.Select(String.Format("KamokuNaibuID = {0}", _
                     chohyoOrderExDataRowNN(0).InyoKamokuNaibuID))
-                    kamokuZandakaZandakaAndKoteihiDataKyoryuZenki = Me.kamokuZandakaAndKoteihiZenkiData.C_ZaiKamokuZandakaAndKoteihi.Select(String.Format("KamokuNaibuID = {0}", _
+                    kamokuZandakaZandakaAndKoteihiDataZenki = Me.kamokuZandakaAndKoteihiZenkiData.C_ZaiKamokuZandakaAndKoteihi.Select(String.Format("KamokuNaibuID = {0}", _
                     chohyoOrderExDataRowNN(0).InyoKamokuNaibuID))
-                    kamokuZandakaZandakaAndKoteihiDataKyoryuZenzenki = Me.kamokuZandakaAndKoteihiZenzenkiData.C_ZaiKamokuZandakaAndKoteihi.Select(String.Format("KamokuNaibuID = {0}", _
+                    kamokuZandakaZandakaAndKoteihiDataZenzenki = Me.kamokuZandakaAndKoteihiZenzenkiData.C_ZaiKamokuZandakaAndKoteihi.Select(String.Format("KamokuNaibuID = {0}", _
                     chohyoOrderExDataRowNN(0).InyoKamokuNaibuID))
-                    kamokuZandakaZandakaAndKoteihiDataKyoryu3kimae = Me.kamokuZandakaAndKoteihi3kimaeData.C_ZaiKamokuZandakaAndKoteihi.Select(String.Format("KamokuNaibuID = {0}", _
+                    kamokuZandakaZandakaAndKoteihiData3kimae = Me.kamokuZandakaAndKoteihi3kimaeData.C_ZaiKamokuZandakaAndKoteihi.Select(String.Format("KamokuNaibuID = {0}", _
                     chohyoOrderExDataRowNN(0).InyoKamokuNaibuID))
-                    kamokuZandakaZandakaAndKoteihiDataKyoryu4kimae = Me.kamokuZandakaAndKoteihi4kimaeData.C_ZaiKamokuZandakaAndKoteihi.Select(String.Format("KamokuNaibuID = {0}", _
+                    kamokuZandakaZandakaAndKoteihiData4kimae = Me.kamokuZandakaAndKoteihi4kimaeData.C_ZaiKamokuZandakaAndKoteihi.Select(String.Format("KamokuNaibuID = {0}", _
                     chohyoOrderExDataRowNN(0).InyoKamokuNaibuID))
 
 
                     ' kingaku1 takes four periods back (kikbn 5) and kingaku5 the current
                     ' period (kikbn 1). Columns with dataUmu 0 are not written.
                     If dataUmu(1) = 1 Then
-                        kingaku1(chohyoOrderExDataRowNN(0).GyoRenban) = SetKamokuKingakuData(kamokuZandakaZandakaAndKoteihiDataKyoryu4kimae(0), tsukisu, 5)
+                        kingaku1(chohyoOrderExDataRowNN(0).GyoRenban) = SetKamokuKingakuData(kamokuZandakaZandakaAndKoteihiData4kimae(0), tsukisu, 5)
                     End If
                     If dataUmu(2) = 1 Then
-                        kingaku2(chohyoOrderExDataRowNN(0).GyoRenban) = SetKamokuKingakuData(kamokuZandakaZandakaAndKoteihiDataKyoryu3kimae(0), tsukisu, 4)
+                        kingaku2(chohyoOrderExDataRowNN(0).GyoRenban) = SetKamokuKingakuData(kamokuZandakaZandakaAndKoteihiData3kimae(0), tsukisu, 4)
                     End If
                     If dataUmu(3) = 1 Then
-                        kingaku3(chohyoOrderExDataRowNN(0).GyoRenban) = SetKamokuKingakuData(kamokuZandakaZandakaAndKoteihiDataKyoryuZenzenki(0), tsukisu, 3)
+                        kingaku3(chohyoOrderExDataRowNN(0).GyoRenban) = SetKamokuKingakuData(kamokuZandakaZandakaAndKoteihiDataZenzenki(0), tsukisu, 3)
                     End If
                     If dataUmu(4) = 1 Then
-                        kingaku4(chohyoOrderExDataRowNN(0).GyoRenban) = SetKamokuKingakuData(kamokuZandakaZandakaAndKoteihiDataKyoryuZenki(0), tsukisu, 2)
+                        kingaku4(chohyoOrderExDataRowNN(0).GyoRenban) = SetKamokuKingakuData(kamokuZandakaZandakaAndKoteihiDataZenki(0), tsukisu, 2)
                     End If
                     If dataUmu(5) = 1 Then
-                        kingaku5(chohyoOrderExDataRowNN(0).GyoRenban) = SetKamokuKingakuData(kamokuZandakaZandakaAndKoteihiDataKyoryuToki(0), tsukisu, 1)
+                        kingaku5(chohyoOrderExDataRowNN(0).GyoRenban) = SetKamokuKingakuData(kamokuZandakaZandakaAndKoteihiDataToki(0), tsukisu, 1)
                     End If
                     ' Account lines are negated in all five columns when KamokuTotalSeifuKbn
                     ' is "M". Total account lines get no flip here.
@@ -760,59 +760,59 @@ Public Class ZaiKbGokiHikakuGenkaiRiekiOutputCreateLogic
 
                         End If
                     Next j
-                    kamokuZandakaZandakaAndKoteihiDataKyoryuToki = Me.kamokuZandakaAndKoteihiTokiData.C_ZaiKamokuZandakaAndKoteihi.Select(whereString.ToString(), _
+                    kamokuZandakaZandakaAndKoteihiDataToki = Me.kamokuZandakaAndKoteihiTokiData.C_ZaiKamokuZandakaAndKoteihi.Select(whereString.ToString(), _
                                                                                                           "KamokuCodeChar ASC")
-                    kamokuZandakaZandakaAndKoteihiDataKyoryuZenki = Me.kamokuZandakaAndKoteihiZenkiData.C_ZaiKamokuZandakaAndKoteihi.Select(whereString.ToString(), _
+                    kamokuZandakaZandakaAndKoteihiDataZenki = Me.kamokuZandakaAndKoteihiZenkiData.C_ZaiKamokuZandakaAndKoteihi.Select(whereString.ToString(), _
                                                                                                           "KamokuCodeChar ASC")
-                    kamokuZandakaZandakaAndKoteihiDataKyoryuZenzenki = Me.kamokuZandakaAndKoteihiZenzenkiData.C_ZaiKamokuZandakaAndKoteihi.Select(whereString.ToString(), _
+                    kamokuZandakaZandakaAndKoteihiDataZenzenki = Me.kamokuZandakaAndKoteihiZenzenkiData.C_ZaiKamokuZandakaAndKoteihi.Select(whereString.ToString(), _
                                                                                                           "KamokuCodeChar ASC")
-                    kamokuZandakaZandakaAndKoteihiDataKyoryu3kimae = Me.kamokuZandakaAndKoteihi3kimaeData.C_ZaiKamokuZandakaAndKoteihi.Select(whereString.ToString(), _
+                    kamokuZandakaZandakaAndKoteihiData3kimae = Me.kamokuZandakaAndKoteihi3kimaeData.C_ZaiKamokuZandakaAndKoteihi.Select(whereString.ToString(), _
                                                                                                           "KamokuCodeChar ASC")
-                    kamokuZandakaZandakaAndKoteihiDataKyoryu4kimae = Me.kamokuZandakaAndKoteihi4kimaeData.C_ZaiKamokuZandakaAndKoteihi.Select(whereString.ToString(), _
+                    kamokuZandakaZandakaAndKoteihiData4kimae = Me.kamokuZandakaAndKoteihi4kimaeData.C_ZaiKamokuZandakaAndKoteihi.Select(whereString.ToString(), _
                                                                                                           "KamokuCodeChar ASC")
                     'あたらしい科目残高テーブルから最小コードを取得(別の科目称である（コードは同じ）場合がある
-                    kamokuZandakaZandakaAndKoteihiDataKyoryuToki = MakeKamokuZandakaData(tsukisu, _
+                    kamokuZandakaZandakaAndKoteihiDataToki = MakeKamokuZandakaData(tsukisu, _
                                                                                          chohyoOrderExDataRowNN(0).GyoRenban, _
-                                                                                         kamokuZandakaZandakaAndKoteihiDataKyoryuToki, _
+                                                                                         kamokuZandakaZandakaAndKoteihiDataToki, _
                                                                                          1)
                     ' MakeKamokuZandakaData has also written this period's amount for the line
                     ' into the kingaku arrays. The row it returns first supplies the code and
                     ' ID this period offers for the display row.
-                    If kamokuZandakaZandakaAndKoteihiDataKyoryuToki.Length <> 0 Then
-                        koumoku(1) = kamokuZandakaZandakaAndKoteihiDataKyoryuToki(0).KamokuCodeChar
-                        tmpID(1) = kamokuZandakaZandakaAndKoteihiDataKyoryuToki(0).KamokuNaibuID
+                    If kamokuZandakaZandakaAndKoteihiDataToki.Length <> 0 Then
+                        koumoku(1) = kamokuZandakaZandakaAndKoteihiDataToki(0).KamokuCodeChar
+                        tmpID(1) = kamokuZandakaZandakaAndKoteihiDataToki(0).KamokuNaibuID
                     End If
-                    kamokuZandakaZandakaAndKoteihiDataKyoryuZenki = MakeKamokuZandakaData(tsukisu, _
+                    kamokuZandakaZandakaAndKoteihiDataZenki = MakeKamokuZandakaData(tsukisu, _
                                                                                           chohyoOrderExDataRowNN(0).GyoRenban, _
-                                                                                          kamokuZandakaZandakaAndKoteihiDataKyoryuZenki, _
+                                                                                          kamokuZandakaZandakaAndKoteihiDataZenki, _
                                                                                           2)
-                    If kamokuZandakaZandakaAndKoteihiDataKyoryuZenki.Length <> 0 Then
-                        koumoku(2) = kamokuZandakaZandakaAndKoteihiDataKyoryuZenki(0).KamokuCodeChar
-                        tmpID(2) = kamokuZandakaZandakaAndKoteihiDataKyoryuZenki(0).KamokuNaibuID
+                    If kamokuZandakaZandakaAndKoteihiDataZenki.Length <> 0 Then
+                        koumoku(2) = kamokuZandakaZandakaAndKoteihiDataZenki(0).KamokuCodeChar
+                        tmpID(2) = kamokuZandakaZandakaAndKoteihiDataZenki(0).KamokuNaibuID
                     End If
-                    kamokuZandakaZandakaAndKoteihiDataKyoryuZenzenki = MakeKamokuZandakaData(tsukisu, _
+                    kamokuZandakaZandakaAndKoteihiDataZenzenki = MakeKamokuZandakaData(tsukisu, _
                                                                                              chohyoOrderExDataRowNN(0).GyoRenban, _
-                                                                                             kamokuZandakaZandakaAndKoteihiDataKyoryuZenzenki, _
+                                                                                             kamokuZandakaZandakaAndKoteihiDataZenzenki, _
                                                                                              3)
-                    If kamokuZandakaZandakaAndKoteihiDataKyoryuZenzenki.Length <> 0 Then
-                        koumoku(3) = kamokuZandakaZandakaAndKoteihiDataKyoryuZenzenki(0).KamokuCodeChar
-                        tmpID(3) = kamokuZandakaZandakaAndKoteihiDataKyoryuZenzenki(0).KamokuNaibuID
+                    If kamokuZandakaZandakaAndKoteihiDataZenzenki.Length <> 0 Then
+                        koumoku(3) = kamokuZandakaZandakaAndKoteihiDataZenzenki(0).KamokuCodeChar
+                        tmpID(3) = kamokuZandakaZandakaAndKoteihiDataZenzenki(0).KamokuNaibuID
                     End If
-                    kamokuZandakaZandakaAndKoteihiDataKyoryu3kimae = MakeKamokuZandakaData(tsukisu, _
+                    kamokuZandakaZandakaAndKoteihiData3kimae = MakeKamokuZandakaData(tsukisu, _
                                                                                            chohyoOrderExDataRowNN(0).GyoRenban, _
-                                                                                           kamokuZandakaZandakaAndKoteihiDataKyoryu3kimae, _
+                                                                                           kamokuZandakaZandakaAndKoteihiData3kimae, _
                                                                                            4)
-                    If kamokuZandakaZandakaAndKoteihiDataKyoryu3kimae.Length <> 0 Then
-                        koumoku(4) = kamokuZandakaZandakaAndKoteihiDataKyoryu3kimae(0).KamokuCodeChar
-                        tmpID(4) = kamokuZandakaZandakaAndKoteihiDataKyoryu3kimae(0).KamokuNaibuID
+                    If kamokuZandakaZandakaAndKoteihiData3kimae.Length <> 0 Then
+                        koumoku(4) = kamokuZandakaZandakaAndKoteihiData3kimae(0).KamokuCodeChar
+                        tmpID(4) = kamokuZandakaZandakaAndKoteihiData3kimae(0).KamokuNaibuID
                     End If
-                    kamokuZandakaZandakaAndKoteihiDataKyoryu4kimae = MakeKamokuZandakaData(tsukisu, _
+                    kamokuZandakaZandakaAndKoteihiData4kimae = MakeKamokuZandakaData(tsukisu, _
                                                                                            chohyoOrderExDataRowNN(0).GyoRenban, _
-                                                                                           kamokuZandakaZandakaAndKoteihiDataKyoryu4kimae, _
+                                                                                           kamokuZandakaZandakaAndKoteihiData4kimae, _
                                                                                            5)
-                    If kamokuZandakaZandakaAndKoteihiDataKyoryu4kimae.Length <> 0 Then
-                        koumoku(5) = kamokuZandakaZandakaAndKoteihiDataKyoryu4kimae(0).KamokuCodeChar
-                        tmpID(5) = kamokuZandakaZandakaAndKoteihiDataKyoryu4kimae(0).KamokuNaibuID
+                    If kamokuZandakaZandakaAndKoteihiData4kimae.Length <> 0 Then
+                        koumoku(5) = kamokuZandakaZandakaAndKoteihiData4kimae(0).KamokuCodeChar
+                        tmpID(5) = kamokuZandakaZandakaAndKoteihiData4kimae(0).KamokuNaibuID
                     End If
                     flg = True
 
