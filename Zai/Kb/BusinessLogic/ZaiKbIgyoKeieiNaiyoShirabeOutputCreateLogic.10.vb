@@ -37,14 +37,14 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
         Dim jissekiYukoKbnflg As Boolean() = New Boolean(3) {}
         Dim tsukisuCnt As Integer = 1
         Dim kijunTsukisu As Integer
-        Dim gosuPlusJotai As Integer
+        Dim shoriTsukisu As Integer
         If tsukisu = 13 Then
             '編集ロジックスーパークラス用的に、一度12月目指定にしておく
             kijunTsukisu = tsukisu - 1
         Else
             kijunTsukisu = tsukisu
         End If
-        gosuPlusJotai = kijunTsukisu
+        shoriTsukisu = kijunTsukisu
 
         'DBから当該月の数字を取得し、「12月以降の実績の有無」というフラグを作成する
         Dim tukisuRow As Zai.Fw.Data.CZaiTsukisuData.C_ZaiTsukisuRow()
@@ -52,31 +52,31 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
         'それよりも前の実績有無フラグ作成処理
         For i = 0 To jissekiYukoKbnflg.Length - 1
             If i <> 0 Then
-                gosuPlusJotai -= 1
+                shoriTsukisu -= 1
                 ' After one step past month 1, lookups switch to the previous period, starting
                 ' at 13.
-                If gosuPlusJotai <= 0 Then
+                If shoriTsukisu <= 0 Then
                     tsukisuCnt += 1
-                    gosuPlusJotai = 13
+                    shoriTsukisu = 13
                 End If
             End If
             ' Month 12 is never looked up: it is read as 11. Stepping down from 13 in the
             ' previous period also lands on 12 and becomes 11. For tsukisu 2 the months
             ' checked are current 2, current 1, previous 13, previous 11.
-            If gosuPlusJotai = 12 Then
-                gosuPlusJotai = 11
+            If shoriTsukisu = 12 Then
+                shoriTsukisu = 11
             End If
 
             ' tokiTsukisuData and zenkiTsukisuData must be loaded before this runs.
             If tsukisuCnt = 1 Then
                 tukisuRow = _
                    CType(tokiTsukisuData.C_ZaiTsukisu.Select( _
-                       String.Format("KiKbn = {0} AND {1} = {2}", 1, "Tsukisu", gosuPlusJotai)),  _
+                       String.Format("KiKbn = {0} AND {1} = {2}", 1, "Tsukisu", shoriTsukisu)),  _
                        Zai.Fw.Data.CZaiTsukisuData.C_ZaiTsukisuRow())
             Else
                 tukisuRow = _
                     CType(zenkiTsukisuData.C_ZaiTsukisu.Select( _
-                        String.Format("KiKbn = {0} AND {1} = {2}", 2, "Tsukisu", gosuPlusJotai)),  _
+                        String.Format("KiKbn = {0} AND {1} = {2}", 2, "Tsukisu", shoriTsukisu)),  _
                         Zai.Fw.Data.CZaiTsukisuData.C_ZaiTsukisuRow())
             End If
             ' If no row matches, the flag keeps the array default of False.
