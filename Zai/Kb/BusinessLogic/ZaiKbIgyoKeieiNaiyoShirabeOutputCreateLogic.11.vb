@@ -42,7 +42,7 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
         Dim zenkiTaishogaiHbiritoArray(12) As Decimal
         Dim tokiTaiinSu As Decimal
         Dim zenkiTaiinSu As Decimal
-        Dim kyuyoTeate As Decimal
+        Dim zenzenkiTaiinSu As Decimal
 
         Dim igyoKeieiBunsekiMeisaiRow As CZaiIgyoKeieiBunsekiMeisaiData.C_ZaiIgyoKeieiBunsekiMeisaiRow
 
@@ -50,7 +50,7 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
 
         Dim komokuNo As Integer
 
-        ' Indexes 1 to 4 hold the per-head values of the zenzenki rows divided by kyuyoTeate, and
+        ' Indexes 1 to 4 hold the per-head values of the zenzenki rows divided by zenzenkiTaiinSu, and
         ' index 0 is unused. They are the base for KeieiZenTaihi of items 1 to 4. The twelve-item
         ' arrays above are likewise indexed by item number from 1.
         Dim uriageKingakuTaishohanniKingaku(4) As Decimal
@@ -70,102 +70,102 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
         ' A period's headcount is the sum of the three SetteiKbn rows ('0', '1', '2') for its
         ' Kikbn, read from column Tsuki<tsukisu>; when tsukisu is 13 that column is Tsuki13. A
         ' missing row counts as 0, and only the first matching row is read. Kikbn '1' feeds
-        ' tokiTaiinSu, '2' feeds zenkiTaiinSu and '3' feeds kyuyoTeate.
-        Dim tokiTaiinSu0 As Decimal
-        Dim zenkiTaiinSu0 As Decimal
+        ' tokiTaiinSu, '2' feeds zenkiTaiinSu and '3' feeds zenzenkiTaiinSu.
+        Dim taiinSuSettei0 As Decimal
+        Dim taiinSuSettei1 As Decimal
 
         If tokiZenshaNinzuDataRow.Length <> 0 Then
-            tokiTaiinSu0 = NDec(tokiZenshaNinzuDataRow(0)("Tsuki" & tsukisu.ToString()))
+            taiinSuSettei0 = NDec(tokiZenshaNinzuDataRow(0)("Tsuki" & tsukisu.ToString()))
         Else
-            tokiTaiinSu0 = 0
+            taiinSuSettei0 = 0
         End If
 
         tokiZenshaNinzuDataRow = DirectCast(zenshaNinzuData.M_ZaiZenshaNinzu.Select("Kikbn = '1' AND SetteiKbn = '1'"), Jalnorex.Ixvorio.Zai.Fw.Data.ZaiZenshaNinzuData.M_ZaiZenshaNinzuRow())
 
         If tokiZenshaNinzuDataRow.Length <> 0 Then
-            zenkiTaiinSu0 = NDec(tokiZenshaNinzuDataRow(0)("Tsuki" & tsukisu.ToString()))
+            taiinSuSettei1 = NDec(tokiZenshaNinzuDataRow(0)("Tsuki" & tsukisu.ToString()))
         Else
-            zenkiTaiinSu0 = 0
+            taiinSuSettei1 = 0
         End If
 
         '前月現在人数取得
         tokiZenshaNinzuDataRow = DirectCast(zenshaNinzuData.M_ZaiZenshaNinzu.Select("Kikbn = '1' AND SetteiKbn = '2'"), Jalnorex.Ixvorio.Zai.Fw.Data.ZaiZenshaNinzuData.M_ZaiZenshaNinzuRow())
 
-        Dim tokiTaiinSu3 As Decimal
+        Dim taiinSuSettei2 As Decimal
 
         If tokiZenshaNinzuDataRow.Length <> 0 Then
-            tokiTaiinSu3 = NDec(tokiZenshaNinzuDataRow(0)("Tsuki" & tsukisu.ToString()))
+            taiinSuSettei2 = NDec(tokiZenshaNinzuDataRow(0)("Tsuki" & tsukisu.ToString()))
         Else
-            tokiTaiinSu3 = 0
+            taiinSuSettei2 = 0
         End If
 
         ' The three scratch variables are reused by the next Kikbn group, so each sum must be
         ' taken before the following selects overwrite them. For example, 5 + 2 + 1 gives a
         ' headcount of 8.
-        tokiTaiinSu = tokiTaiinSu0 + zenkiTaiinSu0 + tokiTaiinSu3
+        tokiTaiinSu = taiinSuSettei0 + taiinSuSettei1 + taiinSuSettei2
 
         '前月現在人数取得
         tokiZenshaNinzuDataRow = DirectCast(zenshaNinzuData.M_ZaiZenshaNinzu.Select("Kikbn = '2' AND SetteiKbn = '0'"), Jalnorex.Ixvorio.Zai.Fw.Data.ZaiZenshaNinzuData.M_ZaiZenshaNinzuRow())
 
         If tokiZenshaNinzuDataRow.Length <> 0 Then
-            tokiTaiinSu0 = NDec(tokiZenshaNinzuDataRow(0)("Tsuki" & tsukisu.ToString()))
+            taiinSuSettei0 = NDec(tokiZenshaNinzuDataRow(0)("Tsuki" & tsukisu.ToString()))
         Else
-            tokiTaiinSu0 = 0
+            taiinSuSettei0 = 0
         End If
 
         tokiZenshaNinzuDataRow = DirectCast(zenshaNinzuData.M_ZaiZenshaNinzu.Select("Kikbn = '2' AND SetteiKbn = '1'"), Jalnorex.Ixvorio.Zai.Fw.Data.ZaiZenshaNinzuData.M_ZaiZenshaNinzuRow())
 
         If tokiZenshaNinzuDataRow.Length <> 0 Then
-            zenkiTaiinSu0 = NDec(tokiZenshaNinzuDataRow(0)("Tsuki" & tsukisu.ToString()))
+            taiinSuSettei1 = NDec(tokiZenshaNinzuDataRow(0)("Tsuki" & tsukisu.ToString()))
         Else
-            zenkiTaiinSu0 = 0
+            taiinSuSettei1 = 0
         End If
 
         '前月現在人数取得
         tokiZenshaNinzuDataRow = DirectCast(zenshaNinzuData.M_ZaiZenshaNinzu.Select("Kikbn = '2' AND SetteiKbn = '2'"), Jalnorex.Ixvorio.Zai.Fw.Data.ZaiZenshaNinzuData.M_ZaiZenshaNinzuRow())
 
         If tokiZenshaNinzuDataRow.Length <> 0 Then
-            tokiTaiinSu3 = NDec(tokiZenshaNinzuDataRow(0)("Tsuki" & tsukisu.ToString()))
+            taiinSuSettei2 = NDec(tokiZenshaNinzuDataRow(0)("Tsuki" & tsukisu.ToString()))
         Else
-            tokiTaiinSu3 = 0
+            taiinSuSettei2 = 0
         End If
 
-        zenkiTaiinSu = tokiTaiinSu0 + zenkiTaiinSu0 + tokiTaiinSu3
+        zenkiTaiinSu = taiinSuSettei0 + taiinSuSettei1 + taiinSuSettei2
 
         '前月現在人数取得
         tokiZenshaNinzuDataRow = DirectCast(zenshaNinzuData.M_ZaiZenshaNinzu.Select("Kikbn = '3' AND SetteiKbn = '0'"), Jalnorex.Ixvorio.Zai.Fw.Data.ZaiZenshaNinzuData.M_ZaiZenshaNinzuRow())
 
         If tokiZenshaNinzuDataRow.Length <> 0 Then
-            tokiTaiinSu0 = NDec(tokiZenshaNinzuDataRow(0)("Tsuki" & tsukisu.ToString()))
+            taiinSuSettei0 = NDec(tokiZenshaNinzuDataRow(0)("Tsuki" & tsukisu.ToString()))
         Else
-            tokiTaiinSu0 = 0
+            taiinSuSettei0 = 0
         End If
 
         '前月現在人数取得
         tokiZenshaNinzuDataRow = DirectCast(zenshaNinzuData.M_ZaiZenshaNinzu.Select("Kikbn = '3' AND SetteiKbn = '1'"), Jalnorex.Ixvorio.Zai.Fw.Data.ZaiZenshaNinzuData.M_ZaiZenshaNinzuRow())
 
         If tokiZenshaNinzuDataRow.Length <> 0 Then
-            zenkiTaiinSu0 = NDec(tokiZenshaNinzuDataRow(0)("Tsuki" & tsukisu.ToString()))
+            taiinSuSettei1 = NDec(tokiZenshaNinzuDataRow(0)("Tsuki" & tsukisu.ToString()))
         Else
-            zenkiTaiinSu0 = 0
+            taiinSuSettei1 = 0
         End If
 
         '前月現在人数取得
         tokiZenshaNinzuDataRow = DirectCast(zenshaNinzuData.M_ZaiZenshaNinzu.Select("Kikbn = '3' AND SetteiKbn = '2'"), Jalnorex.Ixvorio.Zai.Fw.Data.ZaiZenshaNinzuData.M_ZaiZenshaNinzuRow())
 
         If tokiZenshaNinzuDataRow.Length <> 0 Then
-            tokiTaiinSu3 = NDec(tokiZenshaNinzuDataRow(0)("Tsuki" & tsukisu.ToString()))
+            taiinSuSettei2 = NDec(tokiZenshaNinzuDataRow(0)("Tsuki" & tsukisu.ToString()))
         Else
-            tokiTaiinSu3 = 0
+            taiinSuSettei2 = 0
         End If
 
-        ' kyuyoTeate holds the Kikbn '3' headcount sum and is used only as the divisor for the
+        ' zenzenkiTaiinSu holds the Kikbn '3' headcount sum and is used only as the divisor for the
         ' zenzenki per-head values.
-        kyuyoTeate = tokiTaiinSu0 + zenkiTaiinSu0 + tokiTaiinSu3
+        zenzenkiTaiinSu = taiinSuSettei0 + taiinSuSettei1 + taiinSuSettei2
 
         ' Decimal division by zero throws, so a zero headcount leaves all four base values at 0
         ' instead of dividing.
-        If kyuyoTeate <> 0 Then
+        If zenzenkiTaiinSu <> 0 Then
             For komokuNo = 1 To 4
                 Select Case komokuNo
                     Case 1
@@ -176,9 +176,9 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
                             ' The per-head amount is in thousands: 24,000,000 with a headcount of
                             ' 8 gives 24,000,000 / 8 / 1000 = 3,000. Months read HasseiGaku<n>,
                             ' and the year end reads the Zandaka13 balance.
-                            uriageKingakuTaishohanniKingaku(komokuNo) = NDec(zenzenkiJunUriageDataRow(0)("Zandaka" & tsukisu.ToString() & screenFlag)) / kyuyoTeate / 1000
+                            uriageKingakuTaishohanniKingaku(komokuNo) = NDec(zenzenkiJunUriageDataRow(0)("Zandaka" & tsukisu.ToString() & screenFlag)) / zenzenkiTaiinSu / 1000
                         Else
-                            uriageKingakuTaishohanniKingaku(komokuNo) = NDec(zenzenkiJunUriageDataRow(0)("HasseiGaku" & tsukisu.ToString() & screenFlag)) / kyuyoTeate / 1000
+                            uriageKingakuTaishohanniKingaku(komokuNo) = NDec(zenzenkiJunUriageDataRow(0)("HasseiGaku" & tsukisu.ToString() & screenFlag)) / zenzenkiTaiinSu / 1000
                         End If
 
                     Case 2
@@ -192,22 +192,22 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
                                                                          - NDec(zenzenkiRangeIgyoKyushokuZairyohiDataRow(0)("Zandaka13" & screenFlag)) _
                                                                          - NDec(zenzenkiRangeIgyoIryoKiguBihinDataRow(0)("Zandaka13" & screenFlag)) _
                                                                          - NDec(zenzenkiSonotaZairyohiDataRow(0)("Zandaka13" & screenFlag)) _
-                                                                         - NDec(zenzenkiRangeIgyoItakuhiDataRow(0)("Zandaka13" & screenFlag))) / kyuyoTeate / 1000
+                                                                         - NDec(zenzenkiRangeIgyoItakuhiDataRow(0)("Zandaka13" & screenFlag))) / zenzenkiTaiinSu / 1000
                         Else
                             uriageKingakuTaishohanniKingaku(komokuNo) = (NDec(zenzenkiUriageGenkaDataRow(0)("HasseiGaku" & tsukisu.ToString() & screenFlag)) _
                                                                          - NDec(zenzenkiRangeIgyoShinryoZairyohiDataRow(0)("HasseiGaku" & tsukisu.ToString() & screenFlag)) _
                                                                          - NDec(zenzenkiRangeIgyoKyushokuZairyohiDataRow(0)("HasseiGaku" & tsukisu.ToString() & screenFlag)) _
                                                                          - NDec(zenzenkiRangeIgyoIryoKiguBihinDataRow(0)("HasseiGaku" & tsukisu.ToString() & screenFlag)) _
                                                                          - NDec(zenzenkiSonotaZairyohiDataRow(0)("HasseiGaku" & tsukisu.ToString() & screenFlag)) _
-                                                                         - NDec(zenzenkiRangeIgyoItakuhiDataRow(0)("HasseiGaku" & tsukisu.ToString() & screenFlag))) / kyuyoTeate / 1000
+                                                                         - NDec(zenzenkiRangeIgyoItakuhiDataRow(0)("HasseiGaku" & tsukisu.ToString() & screenFlag))) / zenzenkiTaiinSu / 1000
                         End If
 
                     Case 3
                         '計上月の値を取得
                         If tsukisu = 13 Then
-                            uriageKingakuTaishohanniKingaku(komokuNo) = NDec(zenzenkiKeijoSonekiDataRow(0)("Zandaka" & tsukisu.ToString() & screenFlag)) / kyuyoTeate / 1000
+                            uriageKingakuTaishohanniKingaku(komokuNo) = NDec(zenzenkiKeijoSonekiDataRow(0)("Zandaka" & tsukisu.ToString() & screenFlag)) / zenzenkiTaiinSu / 1000
                         Else
-                            uriageKingakuTaishohanniKingaku(komokuNo) = NDec(zenzenkiKeijoSonekiDataRow(0)("HasseiGaku" & tsukisu.ToString() & screenFlag)) / kyuyoTeate / 1000
+                            uriageKingakuTaishohanniKingaku(komokuNo) = NDec(zenzenkiKeijoSonekiDataRow(0)("HasseiGaku" & tsukisu.ToString() & screenFlag)) / zenzenkiTaiinSu / 1000
                         End If
 
                     Case 4
@@ -217,11 +217,11 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
                             ' headcount.
                             uriageKingakuTaishohanniKingaku(komokuNo) = (NDec(zenzenkiRangeIgyoKyuyohiDataRow(0)("Zandaka13" & screenFlag)) _
                                                                          + NDec(zenzenkiRangeIgyoYakuinhoshuDataRow(0)("Zandaka13" & screenFlag))) _
-                                                                         / kyuyoTeate / 1000
+                                                                         / zenzenkiTaiinSu / 1000
                         Else
                             uriageKingakuTaishohanniKingaku(komokuNo) = (NDec(zenzenkiRangeIgyoKyuyohiDataRow(0)("HasseiGaku" & tsukisu.ToString() & screenFlag)) _
                                                                          + NDec(zenzenkiRangeIgyoYakuinhoshuDataRow(0)("HasseiGaku" & tsukisu.ToString() & screenFlag))) _
-                                                                         / kyuyoTeate / 1000
+                                                                         / zenzenkiTaiinSu / 1000
                         End If
                 End Select
             Next
