@@ -40,12 +40,12 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
         Dim GairaiTogetsuMitomeSeikyuKingaku(7 - 1) As Decimal    '外来_c_まど金額
 
         '診療報酬(入院)
-        Dim SinryoHoshusyurui(5 - 1) As Decimal                  '診療報酬(入院)_c_請求金額
+        Dim SinryoHoshuSeikyuKingaku(5 - 1) As Decimal                  '診療報酬(入院)_c_請求金額
         Dim SinryoHoshuMadoKingaku(5 - 1) As Decimal             '診療報酬(入院)_c_発生額
         Dim SinryoHoshuTmitomeMadoKingaku(5 - 1) As Decimal      '診療報酬(入院)_c_まど金額
 
         '診療報酬(外来)
-        Dim SinryoHoshuGairaiSyurui(5 - 1) As Decimal                '診療報酬(外来)_c_請求金額
+        Dim SinryoHoshuGairaiSeikyuKingaku(5 - 1) As Decimal                '診療報酬(外来)_c_請求金額
         Dim SinryoHoshuGairaiMadoKingaku(5 - 1) As Decimal           '診療報酬(外来)_c_発生額
         Dim SinryoHoshuGairaiTmitomeMadoKingaku(5 - 1) As Decimal    '診療報酬(外来)_c_まど金額
 
@@ -60,13 +60,13 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
 
         Dim igyoShunyuUchiwakeMeisaiDetailRow As Zai.Fw2.Data.CZaiIgyoShunyuUchiwakeMeisaiData.C_ZaiIgyoShunyuUchiwakeMeisaiRow
         Dim kessanShiwakeKbnMoji As String
-        Dim totalIgyoSaho As Decimal
+        Dim totalIgyoShunyu As Decimal
         Dim shikinGuriTotal As Decimal
         Dim shikinGuriTmp As Decimal
 
         shikinGuriTotal = 0
         shikinGuriTmp = 0
-        totalIgyoSaho = 0
+        totalIgyoShunyu = 0
 
 
         '決算仕訳区分で名称を変更 2009/02/09
@@ -122,7 +122,7 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
 
         ' This single denominator is used for the share of every row in all five categories.
         ' Category 5 item 4 therefore divides the total by itself.
-        totalIgyoSaho = TogetsuMitomeFukaSonotaIgyoShunyuKingaku(4)
+        totalIgyoShunyu = TogetsuMitomeFukaSonotaIgyoShunyuKingaku(4)
 
         With igyoShunyuUchiwakeMeisaiData
             For i As Integer = 1 To 5
@@ -272,7 +272,7 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
                             End If
 
                             '明細構成比
-                            If (totalIgyoSaho = 0) Then
+                            If (totalIgyoShunyu = 0) Then
                                 igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = 0
                             Else
                                 If (j = 1) Then
@@ -280,17 +280,17 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
                                     ' times 100. For example, 123,456 / 1,000,000 * 100 =
                                     ' 12.3456, which is then passed to RoundDown with
                                     ' CNST_DIGIT = 2.
-                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaNyuinKingaku(1) / totalIgyoSaho * 100, CNST_DIGIT)
+                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaNyuinKingaku(1) / totalIgyoShunyu * 100, CNST_DIGIT)
                                 ElseIf (j = 2) Then
-                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaNyuinKingaku(2) / totalIgyoSaho * 100, CNST_DIGIT)
+                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaNyuinKingaku(2) / totalIgyoShunyu * 100, CNST_DIGIT)
                                 ElseIf (j = 3) Then
-                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaNyuinKingaku(3) / totalIgyoSaho * 100, CNST_DIGIT)
+                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaNyuinKingaku(3) / totalIgyoShunyu * 100, CNST_DIGIT)
                                 ElseIf (j = 4) Then
-                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaNyuinKingaku(4) / totalIgyoSaho * 100, CNST_DIGIT)
+                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaNyuinKingaku(4) / totalIgyoShunyu * 100, CNST_DIGIT)
                                 ElseIf (j = 5) Then
-                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaNyuinKingaku(5) / totalIgyoSaho * 100, CNST_DIGIT)
+                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaNyuinKingaku(5) / totalIgyoShunyu * 100, CNST_DIGIT)
                                 ElseIf (j = 6) Then
-                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaNyuinKingaku(6) / totalIgyoSaho * 100, CNST_DIGIT)
+                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaNyuinKingaku(6) / totalIgyoShunyu * 100, CNST_DIGIT)
                                 End If
                             End If
 
@@ -416,21 +416,21 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
                             End If
 
                             '明細構成比
-                            If (totalIgyoSaho = 0) Then
+                            If (totalIgyoShunyu = 0) Then
                                 igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = 0
                             Else
                                 If (j = 1) Then
-                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaGairaiKingaku(1) / totalIgyoSaho * 100, CNST_DIGIT)
+                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaGairaiKingaku(1) / totalIgyoShunyu * 100, CNST_DIGIT)
                                 ElseIf (j = 2) Then
-                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaGairaiKingaku(2) / totalIgyoSaho * 100, CNST_DIGIT)
+                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaGairaiKingaku(2) / totalIgyoShunyu * 100, CNST_DIGIT)
                                 ElseIf (j = 3) Then
-                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaGairaiKingaku(3) / totalIgyoSaho * 100, CNST_DIGIT)
+                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaGairaiKingaku(3) / totalIgyoShunyu * 100, CNST_DIGIT)
                                 ElseIf (j = 4) Then
-                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaGairaiKingaku(4) / totalIgyoSaho * 100, CNST_DIGIT)
+                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaGairaiKingaku(4) / totalIgyoShunyu * 100, CNST_DIGIT)
                                 ElseIf (j = 5) Then
-                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaGairaiKingaku(5) / totalIgyoSaho * 100, CNST_DIGIT)
+                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaGairaiKingaku(5) / totalIgyoShunyu * 100, CNST_DIGIT)
                                 ElseIf (j = 6) Then
-                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaGairaiKingaku(6) / totalIgyoSaho * 100, CNST_DIGIT)
+                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaGairaiKingaku(6) / totalIgyoShunyu * 100, CNST_DIGIT)
                                 End If
 
                             End If
@@ -469,27 +469,27 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
                                 shikinGuriTotal = NullReplace.NDec(shikinGuriDataRow("ShikinGuriJisseki" & tsukisu.ToString() & kessanShiwakeKbnMoji))
                                 shikinGuriDataRow = ShikinguriinfoData(userContext, 1, "114", shikinGuriDataRow)
                                 shikinGuriTmp = NullReplace.NDec(shikinGuriDataRow("ShikinGuriJisseki" & tsukisu.ToString() & kessanShiwakeKbnMoji))
-                                SinryoHoshusyurui(1) = shikinGuriTotal - shikinGuriTmp
-                                igyoShunyuUchiwakeMeisaiDetailRow.SeiKingaku = SinryoHoshusyurui(1)
+                                SinryoHoshuSeikyuKingaku(1) = shikinGuriTotal - shikinGuriTmp
+                                igyoShunyuUchiwakeMeisaiDetailRow.SeiKingaku = SinryoHoshuSeikyuKingaku(1)
                             ElseIf (j = 2) Then
                                 shikinGuriDataRow = ShikinguriinfoData(userContext, 1, "125", shikinGuriDataRow)
                                 shikinGuriTotal = NullReplace.NDec(shikinGuriDataRow("ShikinGuriJisseki" & tsukisu.ToString() & kessanShiwakeKbnMoji))
                                 shikinGuriDataRow = ShikinguriinfoData(userContext, 1, "124", shikinGuriDataRow)
                                 shikinGuriTmp = NullReplace.NDec(shikinGuriDataRow("ShikinGuriJisseki" & tsukisu.ToString() & kessanShiwakeKbnMoji))
-                                SinryoHoshusyurui(2) = shikinGuriTotal - shikinGuriTmp
-                                igyoShunyuUchiwakeMeisaiDetailRow.SeiKingaku = SinryoHoshusyurui(2)
+                                SinryoHoshuSeikyuKingaku(2) = shikinGuriTotal - shikinGuriTmp
+                                igyoShunyuUchiwakeMeisaiDetailRow.SeiKingaku = SinryoHoshuSeikyuKingaku(2)
                             ElseIf (j = 3) Then
                                 shikinGuriDataRow = ShikinguriinfoData(userContext, 1, "135", shikinGuriDataRow)
                                 shikinGuriTotal = NullReplace.NDec(shikinGuriDataRow("ShikinGuriJisseki" & tsukisu.ToString() & kessanShiwakeKbnMoji))
                                 shikinGuriDataRow = ShikinguriinfoData(userContext, 1, "134", shikinGuriDataRow)
                                 shikinGuriTmp = NullReplace.NDec(shikinGuriDataRow("ShikinGuriJisseki" & tsukisu.ToString() & kessanShiwakeKbnMoji))
-                                SinryoHoshusyurui(3) = shikinGuriTotal - shikinGuriTmp
-                                igyoShunyuUchiwakeMeisaiDetailRow.SeiKingaku = SinryoHoshusyurui(3)
+                                SinryoHoshuSeikyuKingaku(3) = shikinGuriTotal - shikinGuriTmp
+                                igyoShunyuUchiwakeMeisaiDetailRow.SeiKingaku = SinryoHoshuSeikyuKingaku(3)
                             ElseIf (j = 4) Then
                                 ' The total at 4 relies on items 1 to 3 having been stored in
                                 ' earlier passes.
-                                SinryoHoshusyurui(4) = SinryoHoshusyurui(1) + SinryoHoshusyurui(2) + SinryoHoshusyurui(3)
-                                igyoShunyuUchiwakeMeisaiDetailRow.SeiKingaku = SinryoHoshusyurui(4)
+                                SinryoHoshuSeikyuKingaku(4) = SinryoHoshuSeikyuKingaku(1) + SinryoHoshuSeikyuKingaku(2) + SinryoHoshuSeikyuKingaku(3)
+                                igyoShunyuUchiwakeMeisaiDetailRow.SeiKingaku = SinryoHoshuSeikyuKingaku(4)
                             End If
 
                             '発生額
@@ -511,7 +511,7 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
                             If (j < 4) Then
                                 ' Items 1 to 3 get arising minus billed; item 4 takes the sum
                                 ' of those three differences.
-                                SinryoHoshuTmitomeMadoKingaku(j) = SinryoHoshuMadoKingaku(j) - SinryoHoshusyurui(j)
+                                SinryoHoshuTmitomeMadoKingaku(j) = SinryoHoshuMadoKingaku(j) - SinryoHoshuSeikyuKingaku(j)
                                 igyoShunyuUchiwakeMeisaiDetailRow.MadoKingaku = SinryoHoshuTmitomeMadoKingaku(j)
                             ElseIf (j = 4) Then
                                 SinryoHoshuTmitomeMadoKingaku(4) = SinryoHoshuTmitomeMadoKingaku(1) + SinryoHoshuTmitomeMadoKingaku(2) + SinryoHoshuTmitomeMadoKingaku(3)
@@ -530,17 +530,17 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
                             End If
 
                             '明細構成比
-                            If (totalIgyoSaho = 0) Then
+                            If (totalIgyoShunyu = 0) Then
                                 igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = 0
                             Else
                                 If (j = 1) Then
-                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaShinryoHoshuKingaku(1) / totalIgyoSaho * 100, CNST_DIGIT)
+                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaShinryoHoshuKingaku(1) / totalIgyoShunyu * 100, CNST_DIGIT)
                                 ElseIf (j = 2) Then
-                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaShinryoHoshuKingaku(2) / totalIgyoSaho * 100, CNST_DIGIT)
+                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaShinryoHoshuKingaku(2) / totalIgyoShunyu * 100, CNST_DIGIT)
                                 ElseIf (j = 3) Then
-                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaShinryoHoshuKingaku(3) / totalIgyoSaho * 100, CNST_DIGIT)
+                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaShinryoHoshuKingaku(3) / totalIgyoShunyu * 100, CNST_DIGIT)
                                 ElseIf (j = 4) Then
-                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaShinryoHoshuKingaku(4) / totalIgyoSaho * 100, CNST_DIGIT)
+                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaShinryoHoshuKingaku(4) / totalIgyoShunyu * 100, CNST_DIGIT)
                                 End If
 
                             End If
@@ -579,27 +579,27 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
                                 shikinGuriTotal = NullReplace.NDec(shikinGuriDataRow("ShikinGuriJisseki" & tsukisu.ToString() & kessanShiwakeKbnMoji))
                                 shikinGuriDataRow = ShikinguriinfoData(userContext, 1, "144", shikinGuriDataRow)
                                 shikinGuriTmp = NullReplace.NDec(shikinGuriDataRow("ShikinGuriJisseki" & tsukisu.ToString() & kessanShiwakeKbnMoji))
-                                SinryoHoshuGairaiSyurui(1) = shikinGuriTotal - shikinGuriTmp
-                                igyoShunyuUchiwakeMeisaiDetailRow.SeiKingaku = SinryoHoshuGairaiSyurui(1)
+                                SinryoHoshuGairaiSeikyuKingaku(1) = shikinGuriTotal - shikinGuriTmp
+                                igyoShunyuUchiwakeMeisaiDetailRow.SeiKingaku = SinryoHoshuGairaiSeikyuKingaku(1)
                             ElseIf (j = 2) Then
                                 shikinGuriDataRow = ShikinguriinfoData(userContext, 1, "155", shikinGuriDataRow)
                                 shikinGuriTotal = NullReplace.NDec(shikinGuriDataRow("ShikinGuriJisseki" & tsukisu.ToString() & kessanShiwakeKbnMoji))
                                 shikinGuriDataRow = ShikinguriinfoData(userContext, 1, "154", shikinGuriDataRow)
                                 shikinGuriTmp = NullReplace.NDec(shikinGuriDataRow("ShikinGuriJisseki" & tsukisu.ToString() & kessanShiwakeKbnMoji))
-                                SinryoHoshuGairaiSyurui(2) = shikinGuriTotal - shikinGuriTmp
-                                igyoShunyuUchiwakeMeisaiDetailRow.SeiKingaku = SinryoHoshuGairaiSyurui(2)
+                                SinryoHoshuGairaiSeikyuKingaku(2) = shikinGuriTotal - shikinGuriTmp
+                                igyoShunyuUchiwakeMeisaiDetailRow.SeiKingaku = SinryoHoshuGairaiSeikyuKingaku(2)
                             ElseIf (j = 3) Then
                                 shikinGuriDataRow = ShikinguriinfoData(userContext, 1, "165", shikinGuriDataRow)
                                 shikinGuriTotal = NullReplace.NDec(shikinGuriDataRow("ShikinGuriJisseki" & tsukisu.ToString() & kessanShiwakeKbnMoji))
                                 shikinGuriDataRow = ShikinguriinfoData(userContext, 1, "164", shikinGuriDataRow)
                                 shikinGuriTmp = NullReplace.NDec(shikinGuriDataRow("ShikinGuriJisseki" & tsukisu.ToString() & kessanShiwakeKbnMoji))
-                                SinryoHoshuGairaiSyurui(3) = shikinGuriTotal - shikinGuriTmp
-                                igyoShunyuUchiwakeMeisaiDetailRow.SeiKingaku = SinryoHoshuGairaiSyurui(3)
+                                SinryoHoshuGairaiSeikyuKingaku(3) = shikinGuriTotal - shikinGuriTmp
+                                igyoShunyuUchiwakeMeisaiDetailRow.SeiKingaku = SinryoHoshuGairaiSeikyuKingaku(3)
                             ElseIf (j = 4) Then
                                 ' Same ordering rule: items 1 to 3 must already be stored
                                 ' before the total at 4.
-                                SinryoHoshuGairaiSyurui(4) = SinryoHoshuGairaiSyurui(1) + SinryoHoshuGairaiSyurui(2) + SinryoHoshuGairaiSyurui(3)
-                                igyoShunyuUchiwakeMeisaiDetailRow.SeiKingaku = SinryoHoshuGairaiSyurui(4)
+                                SinryoHoshuGairaiSeikyuKingaku(4) = SinryoHoshuGairaiSeikyuKingaku(1) + SinryoHoshuGairaiSeikyuKingaku(2) + SinryoHoshuGairaiSeikyuKingaku(3)
+                                igyoShunyuUchiwakeMeisaiDetailRow.SeiKingaku = SinryoHoshuGairaiSeikyuKingaku(4)
                             End If
 
                             '発生額
@@ -619,7 +619,7 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
 
                             '請求金額と発生額の差額
                             If (j < 4) Then
-                                SinryoHoshuGairaiTmitomeMadoKingaku(j) = SinryoHoshuGairaiMadoKingaku(j) - SinryoHoshuGairaiSyurui(j)
+                                SinryoHoshuGairaiTmitomeMadoKingaku(j) = SinryoHoshuGairaiMadoKingaku(j) - SinryoHoshuGairaiSeikyuKingaku(j)
                                 igyoShunyuUchiwakeMeisaiDetailRow.MadoKingaku = SinryoHoshuGairaiTmitomeMadoKingaku(j)
                             ElseIf (j = 4) Then
                                 SinryoHoshuGairaiTmitomeMadoKingaku(4) = SinryoHoshuGairaiTmitomeMadoKingaku(1) + SinryoHoshuGairaiTmitomeMadoKingaku(2) + SinryoHoshuGairaiTmitomeMadoKingaku(3)
@@ -638,17 +638,17 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
                             End If
 
                             '明細構成比
-                            If (totalIgyoSaho = 0) Then
+                            If (totalIgyoShunyu = 0) Then
                                 igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = 0
                             Else
                                 If (j = 1) Then
-                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaShinryoHoshuGairaiKingaku(1) / totalIgyoSaho * 100, CNST_DIGIT)
+                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaShinryoHoshuGairaiKingaku(1) / totalIgyoShunyu * 100, CNST_DIGIT)
                                 ElseIf (j = 2) Then
-                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaShinryoHoshuGairaiKingaku(2) / totalIgyoSaho * 100, CNST_DIGIT)
+                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaShinryoHoshuGairaiKingaku(2) / totalIgyoShunyu * 100, CNST_DIGIT)
                                 ElseIf (j = 3) Then
-                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaShinryoHoshuGairaiKingaku(3) / totalIgyoSaho * 100, CNST_DIGIT)
+                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaShinryoHoshuGairaiKingaku(3) / totalIgyoShunyu * 100, CNST_DIGIT)
                                 ElseIf (j = 4) Then
-                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaShinryoHoshuGairaiKingaku(4) / totalIgyoSaho * 100, CNST_DIGIT)
+                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaShinryoHoshuGairaiKingaku(4) / totalIgyoShunyu * 100, CNST_DIGIT)
                                 End If
 
                             End If
@@ -683,7 +683,7 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
                                 sonotaIgyoShunyu(1) = NyuinteiSeikyuKingaku(6) + GairaiSeikyuKingaku(6)
                                 igyoShunyuUchiwakeMeisaiDetailRow.SeiKingaku = sonotaIgyoShunyu(1)
                             ElseIf (j = 2) Then
-                                sonotaIgyoShunyu(2) = SinryoHoshusyurui(4) + SinryoHoshuGairaiSyurui(4)
+                                sonotaIgyoShunyu(2) = SinryoHoshuSeikyuKingaku(4) + SinryoHoshuGairaiSeikyuKingaku(4)
                                 igyoShunyuUchiwakeMeisaiDetailRow.SeiKingaku = sonotaIgyoShunyu(2)
                             ElseIf (j = 3) Then
                                 ' Billed amount for item 3 of the totals is always zero here,
@@ -752,17 +752,17 @@ Partial Public Class ZaiKbIgyoKeieiNaiyoShirabeOutputCreateLogic
                             End If
 
                             '明細構成比
-                            If (totalIgyoSaho = 0) Then
+                            If (totalIgyoShunyu = 0) Then
                                 igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = 0
                             Else
                                 If (j = 1) Then
-                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaSonotaIgyoShunyuKingaku(1) / totalIgyoSaho * 100, CNST_DIGIT)
+                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaSonotaIgyoShunyuKingaku(1) / totalIgyoShunyu * 100, CNST_DIGIT)
                                 ElseIf (j = 2) Then
-                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaSonotaIgyoShunyuKingaku(2) / totalIgyoSaho * 100, CNST_DIGIT)
+                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaSonotaIgyoShunyuKingaku(2) / totalIgyoShunyu * 100, CNST_DIGIT)
                                 ElseIf (j = 3) Then
-                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaSonotaIgyoShunyuKingaku(3) / totalIgyoSaho * 100, CNST_DIGIT)
+                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaSonotaIgyoShunyuKingaku(3) / totalIgyoShunyu * 100, CNST_DIGIT)
                                 ElseIf (j = 4) Then
-                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaSonotaIgyoShunyuKingaku(4) / totalIgyoSaho * 100, CNST_DIGIT)
+                                    igyoShunyuUchiwakeMeisaiDetailRow.MeisaiKoseihi = Jalnorex.Ixvorio.Framework.Library.Math.RoundDown(TogetsuMitomeFukaSonotaIgyoShunyuKingaku(4) / totalIgyoShunyu * 100, CNST_DIGIT)
                                 End If
 
                             End If
