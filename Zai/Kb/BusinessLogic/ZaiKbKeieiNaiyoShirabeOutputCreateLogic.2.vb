@@ -47,10 +47,10 @@ Partial Public Class ZaiKbKeieiNaiyoShirabeOutputCreateLogic
         ' passed to the productivity detail, and the sums from the first two go to the
         ' financial detail.
         zenshaNinzuAllDs = CType(zenshaNinzuDac.SelectInfoFw2kikbn(userContext.JimushoID, userContext.Komonsaki.NaibuID, 1, Nothing, Nothing, 0), ZaiZenshaNinzuData)
-        Dim zenshaNinzuKanseikanDs As ZaiZenshaNinzuData
-        zenshaNinzuKanseikanDs = CType(zenshaNinzuDac.SelectInfoFw2kikbn(userContext.JimushoID, userContext.Komonsaki.NaibuID, 2, Nothing, Nothing, 0), ZaiZenshaNinzuData)
-        Dim zenshaNinzuSewakenDs As ZaiZenshaNinzuData
-        zenshaNinzuSewakenDs = CType(zenshaNinzuDac.SelectInfoFw2kikbn(userContext.JimushoID, userContext.Komonsaki.NaibuID, 3, Nothing, Nothing, 0), ZaiZenshaNinzuData)
+        Dim zenshaNinzuZenkiDs As ZaiZenshaNinzuData
+        zenshaNinzuZenkiDs = CType(zenshaNinzuDac.SelectInfoFw2kikbn(userContext.JimushoID, userContext.Komonsaki.NaibuID, 2, Nothing, Nothing, 0), ZaiZenshaNinzuData)
+        Dim zenshaNinzuZenzenkiDs As ZaiZenshaNinzuData
+        zenshaNinzuZenzenkiDs = CType(zenshaNinzuDac.SelectInfoFw2kikbn(userContext.JimushoID, userContext.Komonsaki.NaibuID, 3, Nothing, Nothing, 0), ZaiZenshaNinzuData)
         zenshaNinzuDac = Nothing
 
         '入出金部分
@@ -507,17 +507,17 @@ Partial Public Class ZaiKbKeieiNaiyoShirabeOutputCreateLogic
                 decTokiJinsu = decTokiJinsu + NDec(zenshaNinzuAllDs.M_ZaiZenshaNinzu(i)("Tsuki" & nTsuki.ToString))
             Next
 
-            For i As Integer = 0 To zenshaNinzuKanseikanDs.M_ZaiZenshaNinzu.Count - 1
-                decZenkiJinsu = decZenkiJinsu + NDec(zenshaNinzuKanseikanDs.M_ZaiZenshaNinzu(i)("Tsuki" & nTsuki.ToString))
+            For i As Integer = 0 To zenshaNinzuZenkiDs.M_ZaiZenshaNinzu.Count - 1
+                decZenkiJinsu = decZenkiJinsu + NDec(zenshaNinzuZenkiDs.M_ZaiZenshaNinzu(i)("Tsuki" & nTsuki.ToString))
             Next
 
-            For i As Integer = 0 To zenshaNinzuSewakenDs.M_ZaiZenshaNinzu.Count - 1
-                decZenzenkiJinsu = decZenzenkiJinsu + NDec(zenshaNinzuSewakenDs.M_ZaiZenshaNinzu(i)("Tsuki" & nTsuki.ToString))
+            For i As Integer = 0 To zenshaNinzuZenzenkiDs.M_ZaiZenshaNinzu.Count - 1
+                decZenzenkiJinsu = decZenzenkiJinsu + NDec(zenshaNinzuZenzenkiDs.M_ZaiZenshaNinzu(i)("Tsuki" & nTsuki.ToString))
             Next
 
 
             '経営内容_生産性明細出力
-            SetKeieiSeisanseiMeisai(ZaiKeieiSeisanseiMeisaiArr(nIndex), zenshaNinzuAllDs, zenshaNinzuKanseikanDs, zenshaNinzuSewakenDs, nTsuki)
+            SetKeieiSeisanseiMeisai(ZaiKeieiSeisanseiMeisaiArr(nIndex), zenshaNinzuAllDs, zenshaNinzuZenkiDs, zenshaNinzuZenzenkiDs, nTsuki)
 
 
             '経営内容_財務内容明細
