@@ -143,7 +143,7 @@ ByVal tsukisuData As CZaiTsukisuData)
         tokiZenshainzu = 0
         zenkiZenshainzu = 0
         zenzenkiZenshainzu = 0
-        Dim zenkiJokeiHasshoRange As Decimal
+        Dim zenzenkiKingaku As Decimal
 
         Dim i As Integer
 
@@ -304,7 +304,7 @@ ByVal tsukisuData As CZaiTsukisuData)
             Else
                 ' The per-head amount for the period before last is kept only in this local,
                 ' as the denominator of ZennenTaihi; it is never written to the row.
-                zenkiJokeiHasshoRange = NullReplace.NDec(Me.zenzenkiRangeHeikinKyuyo.C_ZaiKamokuZandakaAndKoteihi(0)("HasseiGaku" & shoriTsuki.ToString & Me.kessanAriNashi)) / (zenzenkiHanabaiZenshainzu + zenzenkiSeizouZenshainzu)
+                zenzenkiKingaku = NullReplace.NDec(Me.zenzenkiRangeHeikinKyuyo.C_ZaiKamokuZandakaAndKoteihi(0)("HasseiGaku" & shoriTsuki.ToString & Me.kessanAriNashi)) / (zenzenkiHanabaiZenshainzu + zenzenkiSeizouZenshainzu)
             End If
         Else
             '当期
@@ -322,7 +322,7 @@ ByVal tsukisuData As CZaiTsukisuData)
             ' ３．前前期
             If Me.zenzenkiRangeHeikinKyuyo.C_ZaiKamokuZandakaAndKoteihi.Count = 0 OrElse (zenzenkiHanabaiZenshainzu + zenzenkiSeizouZenshainzu) = 0 Then
             Else
-                zenkiJokeiHasshoRange = NullReplace.NDec(Me.zenzenkiRangeHeikinKyuyo.C_ZaiKamokuZandakaAndKoteihi(0)("Zandaka13" & Me.kessanAriNashi)) / (zenzenkiHanabaiZenshainzu + zenzenkiSeizouZenshainzu)
+                zenzenkiKingaku = NullReplace.NDec(Me.zenzenkiRangeHeikinKyuyo.C_ZaiKamokuZandakaAndKoteihi(0)("Zandaka13" & Me.kessanAriNashi)) / (zenzenkiHanabaiZenshainzu + zenzenkiSeizouZenshainzu)
             End If
         End If
 
@@ -335,9 +335,9 @@ ByVal tsukisuData As CZaiTsukisuData)
         End If
         ' ZennenTaihi = last period's per-head amount / the period before's × 100. Example:
         ' 900 / 1,200 × 100 = 75.
-        If zenkiJokeiHasshoRange <> 0 Then
+        If zenzenkiKingaku <> 0 Then
             seisanseiMeisaiRow.ZennenTaihi = _
-            Math.RoundDown(seisanseiMeisaiRow.ZennenKingaku / zenkiJokeiHasshoRange * 100, 2)
+            Math.RoundDown(seisanseiMeisaiRow.ZennenKingaku / zenzenkiKingaku * 100, 2)
         End If
 
 
@@ -389,7 +389,7 @@ ByVal tsukisuData As CZaiTsukisuData)
 
         ' Holds the per-head amount for the period before last, used only as the denominator
         ' of ZennenTaihi; the row never receives it.
-        Dim zenzenkiJokeiHasshoRange As Decimal
+        Dim zenzenkiKingaku As Decimal
 
         '年月
         If shoriTsuki <> 13 Then
@@ -410,7 +410,7 @@ ByVal tsukisuData As CZaiTsukisuData)
             ' ３．前前期
             If zenzenkiGokeiKamoku.C_ZaiGokeiKamokuZandaka.Count = 0 OrElse zenzenkiZenshaNinzuSu = 0 Then
             Else
-                zenzenkiJokeiHasshoRange = NullReplace.NDec(zenzenkiGokeiKamoku.C_ZaiGokeiKamokuZandaka(0)("HasseiGaku" + shoriTsuki.ToString & Me.kessanAriNashi)) / zenzenkiZenshaNinzuSu
+                zenzenkiKingaku = NullReplace.NDec(zenzenkiGokeiKamoku.C_ZaiGokeiKamokuZandaka(0)("HasseiGaku" + shoriTsuki.ToString & Me.kessanAriNashi)) / zenzenkiZenshaNinzuSu
             End If
         Else
             ' １．当期
@@ -430,7 +430,7 @@ ByVal tsukisuData As CZaiTsukisuData)
             ' ３．前前期
             If zenzenkiGokeiKamoku.C_ZaiGokeiKamokuZandaka.Count = 0 OrElse zenzenkiZenshaNinzuSu = 0 Then
             Else
-                zenzenkiJokeiHasshoRange = (NullReplace.NDec(zenzenkiGokeiKamoku.C_ZaiGokeiKamokuZandaka(0)("Zandaka13" & Me.kessanAriNashi)) / zenzenkiZenshaNinzuSu)
+                zenzenkiKingaku = (NullReplace.NDec(zenzenkiGokeiKamoku.C_ZaiGokeiKamokuZandaka(0)("Zandaka13" & Me.kessanAriNashi)) / zenzenkiZenshaNinzuSu)
             End If
         End If
 
@@ -441,9 +441,9 @@ ByVal tsukisuData As CZaiTsukisuData)
                 Math.RoundDown(rowKeieiSeisanseiMeisai.TogetsuKingaku / rowKeieiSeisanseiMeisai.ZennenKingaku * 100, 2)
         End If
         ' ZennenTaihi = last / the period before's × 100. Example: 1,200 / 1,000 × 100 = 120.
-        If zenzenkiJokeiHasshoRange <> 0 Then
+        If zenzenkiKingaku <> 0 Then
             rowKeieiSeisanseiMeisai.ZennenTaihi = _
-            Math.RoundDown(rowKeieiSeisanseiMeisai.ZennenKingaku / zenzenkiJokeiHasshoRange * 100, 2)
+            Math.RoundDown(rowKeieiSeisanseiMeisai.ZennenKingaku / zenzenkiKingaku * 100, 2)
         End If
 
 
