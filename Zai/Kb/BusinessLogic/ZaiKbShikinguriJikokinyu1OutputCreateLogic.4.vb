@@ -97,28 +97,28 @@ Partial Public Class ZaiKbShikinguriJikokinyu1OutputCreateLogic
         ' the lookup.
         KiKbn = shoriKiKbn.ToString()
 
-        Dim hmh As ZaiShikinGuriData.M_ZaiShikinGuriRow
+        Dim shikinguriDataRow As ZaiShikinGuriData.M_ZaiShikinGuriRow
 
         ' The lookup uses the office ID and the client's internal ID from the user context
         ' together with the period and code. A row is therefore never shared between clients.
-        hmh = m_shikinguriData.M_ZaiShikinGuri.FindByJimushoIDNaibuIDKiKbnShikinGuriCode(userContext.JimushoID, userContext.Komonsaki.NaibuID, _
+        shikinguriDataRow = m_shikinguriData.M_ZaiShikinGuri.FindByJimushoIDNaibuIDKiKbnShikinGuriCode(userContext.JimushoID, userContext.Komonsaki.NaibuID, _
                                                                                   KiKbn, shoriCode)
-        If (hmh Is Nothing) Then
+        If (shikinguriDataRow Is Nothing) Then
 
-            hmh = m_shikinguriData.M_ZaiShikinGuri.NewM_ZaiShikinGuriRow
-            hmh.JimushoID = userContext.JimushoID
-            hmh.NaibuID = userContext.Komonsaki.NaibuID
-            hmh.KiKbn = KiKbn
-            hmh.ShikinGuriCode = shoriCode
+            shikinguriDataRow = m_shikinguriData.M_ZaiShikinGuri.NewM_ZaiShikinGuriRow
+            shikinguriDataRow.JimushoID = userContext.JimushoID
+            shikinguriDataRow.NaibuID = userContext.Komonsaki.NaibuID
+            shikinguriDataRow.KiKbn = KiKbn
+            shikinguriDataRow.ShikinGuriCode = shoriCode
             ' Both the plain columns and the KessanNashi columns for months 1 to 13 are
             ' zeroed, so every suffix a caller can use reads 0 on a new row.
             For j As Integer = 1 To 13
-                hmh.Item(String.Format("ShikinGuriJisseki{0}", j)) = 0D
-                hmh.Item(String.Format("ShikinGuriJisseki{0}KessanNashi", j)) = 0D
+                shikinguriDataRow.Item(String.Format("ShikinGuriJisseki{0}", j)) = 0D
+                shikinguriDataRow.Item(String.Format("ShikinGuriJisseki{0}KessanNashi", j)) = 0D
             Next
         End If
         ' A row that was just created is returned without being added to M_ZaiShikinGuri.
-        Return hmh
+        Return shikinguriDataRow
     End Function
 
 
