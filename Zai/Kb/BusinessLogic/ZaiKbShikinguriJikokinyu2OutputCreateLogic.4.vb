@@ -26,7 +26,7 @@ Partial Public Class ZaiKbShikinguriJikokinyu2OutputCreateLogic
     ' Adds 100 rows: 20 items for each of the three dated columns, then 20 for each of the two
     ' difference columns. Shares are in percent.
     Dim drs As CZaiJikokinyuShikintsukaimichi2MeisaiData.C_ZaiJikokinyuShikintsukaimichi2MeisaiRow
-    Dim KTU0 As Integer
+    Dim wkTsukisu As Integer
 
     Dim dtUtil As New DateUtil
 
@@ -58,17 +58,17 @@ Partial Public Class ZaiKbShikinguriJikokinyu2OutputCreateLogic
     Dim EigyogaiShiharaiTegata() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
     Dim GenkaShokyaku() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
     Dim Genkin() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
-    Dim choujudekinn() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
+    Dim GensonSonshitsuRuikei() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
     Dim Kaikakekin() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
-    Dim KoteiSankanOut() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
+    Dim KoteiShisanAsshuku() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
     Dim Mibaraikin() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
     Dim Mishukin() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
-    Dim tyususyu() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
+    Dim ShiharaiRisoku() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
     Dim Shiharaitegata() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
-    Dim SihonkiKariirekin() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
-    Dim JoukyuukanDekin() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
+    Dim ShihonkinMotoirekin() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
+    Dim SknGenkinAndRyudoseiYokin() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
     Dim TankiKariirekin() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
-    Dim choujuttsuku() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
+    Dim UketoriRisoku() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
     Dim Uketoritegata() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
     Dim Urikakekin() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
     Dim WaribikiTegataRows() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
@@ -76,15 +76,15 @@ Partial Public Class ZaiKbShikinguriJikokinyu2OutputCreateLogic
     Dim koseihiBunbo1 As Decimal
     Dim koseihiBunbo2 As Decimal
 
-    KTU0 = tsukisu
+    wkTsukisu = tsukisu
     ' Month 13 is looked up as month 12 for its period and date fields.
-    If KTU0 <> 13 Then
-      sbJoken.AppendFormat("KiKbn = 1 AND Tsukisu = {0}", KTU0)
+    If wkTsukisu <> 13 Then
+      sbJoken.AppendFormat("KiKbn = 1 AND Tsukisu = {0}", wkTsukisu)
       ' A row for the month must exist, because element (0) is read directly.
       shoriTsukisuDataRow = CType(tsukisuData(0).C_ZaiTsukisu.Select(sbJoken.ToString), CZaiTsukisuData.C_ZaiTsukisuRow())
     Else
-      KTU0 -= 1
-      sbJoken.AppendFormat("KiKbn = 1 AND Tsukisu = {0}", KTU0)
+      wkTsukisu -= 1
+      sbJoken.AppendFormat("KiKbn = 1 AND Tsukisu = {0}", wkTsukisu)
       shoriTsukisuDataRow = CType(tsukisuData(0).C_ZaiTsukisu.Select(sbJoken.ToString), CZaiTsukisuData.C_ZaiTsukisuRow())
     End If
     ' Slot 0 is the month being reported; slots 1-12 are filled by the walk below.
@@ -109,13 +109,13 @@ Partial Public Class ZaiKbShikinguriJikokinyu2OutputCreateLogic
     ' get current-period months 4, 3, 2 and 1. Slot 5 gets month 13 of the previous period.
     ' Month 12 is skipped, and slots 6-12 get previous-period months 11 down to 5.
     For i As Integer = 1 To 12
-      KTU0 -= 1
-      Select Case KTU0
+      wkTsukisu -= 1
+      Select Case wkTsukisu
         Case 0
 
           ' Set to 14 because the decrement at the top of the next pass turns it into 13, so the
           ' previous period is entered at month 13.
-          KTU0 = 14
+          wkTsukisu = 14
           i -= 1
           Continue For
         ' Month 12 never takes a slot; the walk goes straight from 13 to 11.
@@ -127,9 +127,9 @@ Partial Public Class ZaiKbShikinguriJikokinyu2OutputCreateLogic
           ' Months below the starting month come from the current period (tsukisuData(0), KiKbn
           ' = 1). Every other month comes from the previous period (tsukisuData(1), KiKbn = 2),
           ' and so does slot 12 whatever its month.
-          If KTU0 < tsukisu AndAlso i <> 12 Then
+          If wkTsukisu < tsukisu AndAlso i <> 12 Then
             sbJoken.Length = 0
-            sbJoken.AppendFormat("KiKbn = 1 AND Tsukisu = {0}", KTU0)
+            sbJoken.AppendFormat("KiKbn = 1 AND Tsukisu = {0}", wkTsukisu)
             shoriTsukisuDataRow = CType(tsukisuData(0).C_ZaiTsukisu.Select(sbJoken.ToString), CZaiTsukisuData.C_ZaiTsukisuRow())
             ' An invalid month in the current period does not fill a slot; the same slot is
             ' retried with the month before it.
@@ -150,7 +150,7 @@ Partial Public Class ZaiKbShikinguriJikokinyu2OutputCreateLogic
             End If
           Else
             sbJoken.Length = 0
-            sbJoken.AppendFormat("KiKbn = 2 AND Tsukisu = {0}", KTU0)
+            sbJoken.AppendFormat("KiKbn = 2 AND Tsukisu = {0}", wkTsukisu)
             shoriTsukisuDataRow = CType(tsukisuData(1).C_ZaiTsukisu.Select(sbJoken.ToString), CZaiTsukisuData.C_ZaiTsukisuRow())
             ' In the previous period an invalid month still fills its slot; it is only flagged
             ' as invalid.
@@ -215,17 +215,17 @@ Partial Public Class ZaiKbShikinguriJikokinyu2OutputCreateLogic
 
       Choukikariirekin = GetKamokuZanDataRow(rangeChokikariirekin, kamokuZanData(shoriKiKbn(i)))
 
-      SihonkiKariirekin = GetKamokuZanDataRow(rangeShihonkinMotoirekin, kamokuZanData(shoriKiKbn(i)))
+      ShihonkinMotoirekin = GetKamokuZanDataRow(rangeShihonkinMotoirekin, kamokuZanData(shoriKiKbn(i)))
 
-      tyususyu = GetKamokuZanDataRow(rangeShiharaiRisoku, kamokuZanData(shoriKiKbn(i)))
+      ShiharaiRisoku = GetKamokuZanDataRow(rangeShiharaiRisoku, kamokuZanData(shoriKiKbn(i)))
 
-      choujuttsuku = GetKamokuZanDataRow(rangeUketoriRisoku, kamokuZanData(shoriKiKbn(i)))
+      UketoriRisoku = GetKamokuZanDataRow(rangeUketoriRisoku, kamokuZanData(shoriKiKbn(i)))
 
-      KoteiSankanOut = GetKamokuZanDataRow(rangeKoteiShisanAsshuku, kamokuZanData(shoriKiKbn(i)))
+      KoteiShisanAsshuku = GetKamokuZanDataRow(rangeKoteiShisanAsshuku, kamokuZanData(shoriKiKbn(i)))
 
-      choujudekinn = GetKamokuZanDataRow(rangeGensonSonshitsuRuikei, kamokuZanData(shoriKiKbn(i)))
+      GensonSonshitsuRuikei = GetKamokuZanDataRow(rangeGensonSonshitsuRuikei, kamokuZanData(shoriKiKbn(i)))
 
-      JoukyuukanDekin = GetKamokuZanDataRow(rangeSknGenkinAndRyudoseiYokin, kamokuZanData(shoriKiKbn(i)))
+      SknGenkinAndRyudoseiYokin = GetKamokuZanDataRow(rangeSknGenkinAndRyudoseiYokin, kamokuZanData(shoriKiKbn(i)))
 
       '集計科目残高マスタから対象データを取得
       gokei_RyudoseiYokin = GetGokeiKamokuZanData(gokeiRyudoseiYokin, gokeiZanData(shoriKiKbn(i)))
@@ -252,16 +252,16 @@ Partial Public Class ZaiKbShikinguriJikokinyu2OutputCreateLogic
 
       ' Items 12 and 20 are the bases for the shares of items 1-11 and 13-19, but their own
       ' cases come last in the row loop, so they are worked out here first. For item 12 the two
-      ' SihonkiKariirekin terms cancel, leaving JunShisan, minus GenkaShokyaku, plus Fusai,
+      ' ShihonkinMotoirekin terms cancel, leaving JunShisan, minus GenkaShokyaku, plus Fusai,
       ' which is the same as item 4 plus item 11. Item 20 is Shisan less GenkaShokyaku,
-      ' KoteiSankanOut and choujudekinn, which equals items 13 to 17 plus item 19.
+      ' KoteiShisanAsshuku and GensonSonshitsuRuikei, which equals items 13 to 17 plus item 19.
       If i = 0 Then
 
         keisan1 = GokeiKamokuZandakaShukei(gokei_JunShisan, shoriTsukisu(i))
-        keisan2 = KanjoKamokuZandakaShukei(SihonkiKariirekin, shoriTsukisu(i))
+        keisan2 = KanjoKamokuZandakaShukei(ShihonkinMotoirekin, shoriTsukisu(i))
         keisan3 = KanjoKamokuZandakaShukei(GenkaShokyaku, shoriTsukisu(i)) * -1
         keisan4 = GokeiKamokuZandakaShukei(gokei_Fusai, shoriTsukisu(i))
-        ' Take JunShisan 5,000,000, SihonkiKariirekin 1,000,000, GenkaShokyaku -800,000 and
+        ' Take JunShisan 5,000,000, ShihonkinMotoirekin 1,000,000, GenkaShokyaku -800,000 and
         ' Fusai 3,000,000. Then item 1 = 4,000,000, item 2 = 800,000, item 3 = 1,000,000, item 4
         ' = 5,800,000, item 11 = 3,000,000 and item 12 = 8,800,000. Item 1's share is then
         ' 45.45.
@@ -269,36 +269,36 @@ Partial Public Class ZaiKbShikinguriJikokinyu2OutputCreateLogic
 
         keisan1 = GokeiKamokuZandakaShukei(gokei_Shisan, shoriTsukisu(i))
         keisan2 = KanjoKamokuZandakaShukei(GenkaShokyaku, shoriTsukisu(i))
-        keisan3 = KanjoKamokuZandakaShukei(KoteiSankanOut, shoriTsukisu(i))
-        keisan4 = KanjoKamokuZandakaShukei(choujudekinn, shoriTsukisu(i))
+        keisan3 = KanjoKamokuZandakaShukei(KoteiShisanAsshuku, shoriTsukisu(i))
+        keisan4 = KanjoKamokuZandakaShukei(GensonSonshitsuRuikei, shoriTsukisu(i))
         result0(20) = keisan1 - keisan2 - keisan3 - keisan4
 
       ElseIf i = 6 Then
 
         keisan1 = GokeiKamokuZandakaShukei(gokei_JunShisan, shoriTsukisu(i))
-        keisan2 = KanjoKamokuZandakaShukei(SihonkiKariirekin, shoriTsukisu(i))
+        keisan2 = KanjoKamokuZandakaShukei(ShihonkinMotoirekin, shoriTsukisu(i))
         keisan3 = KanjoKamokuZandakaShukei(GenkaShokyaku, shoriTsukisu(i)) * -1
         keisan4 = GokeiKamokuZandakaShukei(gokei_Fusai, shoriTsukisu(i))
         result6(12) = keisan1 - keisan2 + keisan3 + keisan2 + keisan4
 
         keisan1 = GokeiKamokuZandakaShukei(gokei_Shisan, shoriTsukisu(i))
         keisan2 = KanjoKamokuZandakaShukei(GenkaShokyaku, shoriTsukisu(i))
-        keisan3 = KanjoKamokuZandakaShukei(KoteiSankanOut, shoriTsukisu(i))
-        keisan4 = KanjoKamokuZandakaShukei(choujudekinn, shoriTsukisu(i))
+        keisan3 = KanjoKamokuZandakaShukei(KoteiShisanAsshuku, shoriTsukisu(i))
+        keisan4 = KanjoKamokuZandakaShukei(GensonSonshitsuRuikei, shoriTsukisu(i))
         result6(20) = keisan1 - keisan2 - keisan3 - keisan4
 
       ElseIf i = 12 Then
 
         keisan1 = GokeiKamokuZandakaShukei(gokei_JunShisan, shoriTsukisu(i))
-        keisan2 = KanjoKamokuZandakaShukei(SihonkiKariirekin, shoriTsukisu(i))
+        keisan2 = KanjoKamokuZandakaShukei(ShihonkinMotoirekin, shoriTsukisu(i))
         keisan3 = KanjoKamokuZandakaShukei(GenkaShokyaku, shoriTsukisu(i)) * -1
         keisan4 = GokeiKamokuZandakaShukei(gokei_Fusai, shoriTsukisu(i))
         result12(12) = keisan1 - keisan2 + keisan3 + keisan2 + keisan4
 
         keisan1 = GokeiKamokuZandakaShukei(gokei_Shisan, shoriTsukisu(i))
         keisan2 = KanjoKamokuZandakaShukei(GenkaShokyaku, shoriTsukisu(i))
-        keisan3 = KanjoKamokuZandakaShukei(KoteiSankanOut, shoriTsukisu(i))
-        keisan4 = KanjoKamokuZandakaShukei(choujudekinn, shoriTsukisu(i))
+        keisan3 = KanjoKamokuZandakaShukei(KoteiShisanAsshuku, shoriTsukisu(i))
+        keisan4 = KanjoKamokuZandakaShukei(GensonSonshitsuRuikei, shoriTsukisu(i))
         result12(20) = keisan1 - keisan2 - keisan3 - keisan4
 
       End If
@@ -353,7 +353,7 @@ Partial Public Class ZaiKbShikinguriJikokinyu2OutputCreateLogic
           Case 1
             keisan1 = GokeiKamokuZandakaShukei(gokei_JunShisan, shoriTsukisu(i))
 
-            keisan2 = KanjoKamokuZandakaShukei(SihonkiKariirekin, shoriTsukisu(i))
+            keisan2 = KanjoKamokuZandakaShukei(ShihonkinMotoirekin, shoriTsukisu(i))
 
             drs.Kingaku = keisan1 - keisan2
             If i = 0 Then
@@ -390,7 +390,7 @@ Partial Public Class ZaiKbShikinguriJikokinyu2OutputCreateLogic
             End If
 
           Case 3
-            drs.Kingaku = KanjoKamokuZandakaShukei(SihonkiKariirekin, shoriTsukisu(i))
+            drs.Kingaku = KanjoKamokuZandakaShukei(ShihonkinMotoirekin, shoriTsukisu(i))
 
             If i = 0 Then
               result0(3) = drs.Kingaku
@@ -573,8 +573,8 @@ Partial Public Class ZaiKbShikinguriJikokinyu2OutputCreateLogic
           Case 13
             keisan1 = GokeiKamokuZandakaShukei(gokei_KoteiShisan, shoriTsukisu(i))
             keisan2 = KanjoKamokuZandakaShukei(GenkaShokyaku, shoriTsukisu(i))
-            keisan3 = KanjoKamokuZandakaShukei(KoteiSankanOut, shoriTsukisu(i))
-            keisan4 = KanjoKamokuZandakaShukei(choujudekinn, shoriTsukisu(i))
+            keisan3 = KanjoKamokuZandakaShukei(KoteiShisanAsshuku, shoriTsukisu(i))
+            keisan4 = KanjoKamokuZandakaShukei(GensonSonshitsuRuikei, shoriTsukisu(i))
 
             drs.Kingaku = keisan1 - keisan2 - keisan3 - keisan4
 
@@ -685,8 +685,8 @@ Partial Public Class ZaiKbShikinguriJikokinyu2OutputCreateLogic
           Case 19
             keisan1 = GokeiKamokuZandakaShukei(gokei_Shisan, shoriTsukisu(i))
             keisan2 = KanjoKamokuZandakaShukei(GenkaShokyaku, shoriTsukisu(i))
-            keisan3 = KanjoKamokuZandakaShukei(KoteiSankanOut, shoriTsukisu(i))
-            keisan4 = KanjoKamokuZandakaShukei(choujudekinn, shoriTsukisu(i))
+            keisan3 = KanjoKamokuZandakaShukei(KoteiShisanAsshuku, shoriTsukisu(i))
+            keisan4 = KanjoKamokuZandakaShukei(GensonSonshitsuRuikei, shoriTsukisu(i))
 
             If i = 0 Then
               ' Item 19 is what remains of the base after items 13 to 17, so items 13-17 plus
