@@ -67,8 +67,8 @@ Partial Public Class ZaiKbShikinguriJikokinyu2OutputCreateLogic
         ' averages of borrowings, fixed deposits, interest paid and interest received, with
         ' net borrowing, net interest and the rate derived from them. The shori* fields and
         ' shoriTsukisuDataRow are overwritten along the way.
-        Dim eraYYMMDD As New DateUtil
-        Dim jepa As JapaneseEra
+        Dim dtUtil As New DateUtil
+        Dim wareki As JapaneseEra
 
         Dim sysDate As Integer
 
@@ -224,21 +224,21 @@ Partial Public Class ZaiKbShikinguriJikokinyu2OutputCreateLogic
 
 
             'システム日付　こっちが前月末
-            jepa = eraYYMMDD.ToJapaneseEra(shoriKikanTo(i))
+            wareki = dtUtil.ToJapaneseEra(shoriKikanTo(i))
             ' The From side of each slot is the era, year and month of that slot's KikanTo.
             ' For a window, that is the period end of its earliest month.
-            tsukisuArray(i) = jepa.Era
-            yyArray(i) = jepa.Year
-            mmArray(i) = jepa.Month
+            tsukisuArray(i) = wareki.Era
+            yyArray(i) = wareki.Year
+            mmArray(i) = wareki.Month
 
 
             'システム日付　こっちが前月末
-            jepa = eraYYMMDD.ToJapaneseEra(shoriKikanTo(1))
+            wareki = dtUtil.ToJapaneseEra(shoriKikanTo(1))
             ' This is always slot 1, so every window ends at the current month. Only the From
             ' side differs between the 3-, 6- and 12-month rows.
-            toTsukisuArray(i) = jepa.Era
-            toYYArray(i) = jepa.Year
-            toMMArray(i) = jepa.Month
+            toTsukisuArray(i) = wareki.Era
+            toYYArray(i) = wareki.Year
+            toMMArray(i) = wareki.Month
 
             If shoriYukoKbn(i) Then
 
