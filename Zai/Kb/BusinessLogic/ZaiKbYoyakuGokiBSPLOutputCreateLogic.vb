@@ -242,7 +242,7 @@ Public Class ZaiKbYoyakuGokiBSPLOutputCreateLogic
         Dim ninzu5zennen As Decimal
         Dim ninzu4zennen As Decimal
         Dim ninzu3zennen As Decimal
-        Dim jahpdate As JapaneseEra
+        Dim eraDate As JapaneseEra
 
         yoyakuGokiBSPLHeaderDataRow.KomonsakiID = userContext.Komonsaki.KomonsakiID
         yoyakuGokiBSPLHeaderDataRow.KomonsakiName = userContext.Komonsaki.Name
@@ -255,19 +255,19 @@ Public Class ZaiKbYoyakuGokiBSPLOutputCreateLogic
 
         '末日を出力
         tsukisu13 = tsukisuDataRow(0).Tsukisu
-        jahpdate = dtUtil.ToJapaneseEra(tsukisuDataRow(0).KikanTo)
-        yoyakuGokiBSPLHeaderDataRow.TeishutsuGengo = jahpdate.Era
-        yoyakuGokiBSPLHeaderDataRow.TeishutsuNen = jahpdate.Year
-        yoyakuGokiBSPLHeaderDataRow.TeishutsuTsuki = jahpdate.Month
+        eraDate = dtUtil.ToJapaneseEra(tsukisuDataRow(0).KikanTo)
+        yoyakuGokiBSPLHeaderDataRow.TeishutsuGengo = eraDate.Era
+        yoyakuGokiBSPLHeaderDataRow.TeishutsuNen = eraDate.Year
+        yoyakuGokiBSPLHeaderDataRow.TeishutsuTsuki = eraDate.Month
         ' The month of the current period's end date labels every period. For example, an end
         ' date in month 3 gives "3月期" in each Nendo column that uses the month label.
-        Dim nendoTsukisu13 As Integer = jahpdate.Month
-        yoyakuGokiBSPLHeaderDataRow.TeishutsuHi = jahpdate.Day
+        Dim nendoTsukisu13 As Integer = eraDate.Month
+        yoyakuGokiBSPLHeaderDataRow.TeishutsuHi = eraDate.Day
 
         Dim sumNinzu13 As Decimal
         Dim nendo5Tsukisu13() As ZaiZenshaNinzuData.M_ZaiZenshaNinzuRow
-        Dim nendo5Tsukisu13Tomaru() As ZaiZenshaNinzuData.M_ZaiZenshaNinzuRow
-        Dim nendo5Tsukisu13Yotaku() As ZaiZenshaNinzuData.M_ZaiZenshaNinzuRow
+        Dim nendo5Tsukisu13Eigyo() As ZaiZenshaNinzuData.M_ZaiZenshaNinzuRow
+        Dim nendo5Tsukisu13Seizo() As ZaiZenshaNinzuData.M_ZaiZenshaNinzuRow
 
         '期ごとに全社人数を取得（13月決算の場合1月～13月）
         For kikbn As Integer = 5 To 1 Step -1                               '決算期区分が1から始まる場合、-1へ修正
@@ -284,13 +284,13 @@ Public Class ZaiKbYoyakuGokiBSPLOutputCreateLogic
                 tsukisuDataRow = CType(tsukisuData.C_ZaiTsukisu.Select(String.Format("KiKbn = {0} AND Tsukisu = {1} ", kikbn, tsukisu)), CZaiTsukisuData.C_ZaiTsukisuRow())
             End If
 
-            jahpdate = dtUtil.ToJapaneseEra(tsukisuDataRow(0).KikanTo)
+            eraDate = dtUtil.ToJapaneseEra(tsukisuDataRow(0).KikanTo)
             ' Nendo5 describes kikbn 1 and Nendo1 describes kikbn 5, in the same order as
             ' Kingaku5 to Kingaku1.
             Select Case kikbn
                 Case 1
-                    yoyakuGokiBSPLHeaderDataRow.Nendo5Gengo = jahpdate.Era
-                    yoyakuGokiBSPLHeaderDataRow.Nendo5Nen = jahpdate.Year
+                    yoyakuGokiBSPLHeaderDataRow.Nendo5Gengo = eraDate.Era
+                    yoyakuGokiBSPLHeaderDataRow.Nendo5Nen = eraDate.Year
 
                     ' A tsukisu above 13 leaves Nendo5 unset.
                     If (tsukisu = 13) Then
@@ -299,32 +299,32 @@ Public Class ZaiKbYoyakuGokiBSPLOutputCreateLogic
                         yoyakuGokiBSPLHeaderDataRow.Nendo5 = nendoTsukisu13.ToString() + "月期"
                     End If
                 Case 2
-                    yoyakuGokiBSPLHeaderDataRow.Nendo4Gengo = jahpdate.Era
-                    yoyakuGokiBSPLHeaderDataRow.Nendo4Nen = jahpdate.Year
+                    yoyakuGokiBSPLHeaderDataRow.Nendo4Gengo = eraDate.Era
+                    yoyakuGokiBSPLHeaderDataRow.Nendo4Nen = eraDate.Year
                     If (outputStyleDataRow.KbYoyaku5kiZennnenOutput = "0") Then
                         yoyakuGokiBSPLHeaderDataRow.Nendo4 = "期末累計"
                     ElseIf (outputStyleDataRow.KbYoyaku5kiZennnenOutput = "1") Then
                         yoyakuGokiBSPLHeaderDataRow.Nendo4 = nendoTsukisu13.ToString() + "月期"
                     End If
                 Case 3
-                    yoyakuGokiBSPLHeaderDataRow.Nendo3Gengo = jahpdate.Era
-                    yoyakuGokiBSPLHeaderDataRow.Nendo3Nen = jahpdate.Year
+                    yoyakuGokiBSPLHeaderDataRow.Nendo3Gengo = eraDate.Era
+                    yoyakuGokiBSPLHeaderDataRow.Nendo3Nen = eraDate.Year
                     If (outputStyleDataRow.KbYoyaku5kiZennnenOutput = "0") Then
                         yoyakuGokiBSPLHeaderDataRow.Nendo3 = "期末累計"
                     ElseIf (outputStyleDataRow.KbYoyaku5kiZennnenOutput = "1") Then
                         yoyakuGokiBSPLHeaderDataRow.Nendo3 = nendoTsukisu13.ToString() + "月期"
                     End If
                 Case 4
-                    yoyakuGokiBSPLHeaderDataRow.Nendo2Gengo = jahpdate.Era
-                    yoyakuGokiBSPLHeaderDataRow.Nendo2Nen = jahpdate.Year
+                    yoyakuGokiBSPLHeaderDataRow.Nendo2Gengo = eraDate.Era
+                    yoyakuGokiBSPLHeaderDataRow.Nendo2Nen = eraDate.Year
                     If (outputStyleDataRow.KbYoyaku5kiZennnenOutput = "0") Then
                         yoyakuGokiBSPLHeaderDataRow.Nendo2 = "期末累計"
                     ElseIf (outputStyleDataRow.KbYoyaku5kiZennnenOutput = "1") Then
                         yoyakuGokiBSPLHeaderDataRow.Nendo2 = nendoTsukisu13.ToString() + "月期"
                     End If
                 Case 5
-                    yoyakuGokiBSPLHeaderDataRow.Nendo1Gengo = jahpdate.Era
-                    yoyakuGokiBSPLHeaderDataRow.Nendo1Nen = jahpdate.Year
+                    yoyakuGokiBSPLHeaderDataRow.Nendo1Gengo = eraDate.Era
+                    yoyakuGokiBSPLHeaderDataRow.Nendo1Nen = eraDate.Year
                     If (outputStyleDataRow.KbYoyaku5kiZennnenOutput = "0") Then
                         yoyakuGokiBSPLHeaderDataRow.Nendo1 = "期末累計"
                     ElseIf (outputStyleDataRow.KbYoyaku5kiZennnenOutput = "1") Then
@@ -335,8 +335,8 @@ Public Class ZaiKbYoyakuGokiBSPLOutputCreateLogic
 
             '期ごとの設定人数を取得
             nendo5Tsukisu13 = CType(zenshaNinzuData.M_ZaiZenshaNinzu.Select(String.Format("Kikbn = '{0}' AND SetteiKbn = '0'", kikbn)), ZaiZenshaNinzuData.M_ZaiZenshaNinzuRow())
-            nendo5Tsukisu13Tomaru = CType(zenshaNinzuData.M_ZaiZenshaNinzu.Select(String.Format("Kikbn = '{0}' AND SetteiKbn = '1'", kikbn)), ZaiZenshaNinzuData.M_ZaiZenshaNinzuRow())
-            nendo5Tsukisu13Yotaku = CType(zenshaNinzuData.M_ZaiZenshaNinzu.Select(String.Format("Kikbn = '{0}' AND SetteiKbn = '2'", kikbn)), ZaiZenshaNinzuData.M_ZaiZenshaNinzuRow())
+            nendo5Tsukisu13Eigyo = CType(zenshaNinzuData.M_ZaiZenshaNinzu.Select(String.Format("Kikbn = '{0}' AND SetteiKbn = '1'", kikbn)), ZaiZenshaNinzuData.M_ZaiZenshaNinzuRow())
+            nendo5Tsukisu13Seizo = CType(zenshaNinzuData.M_ZaiZenshaNinzu.Select(String.Format("Kikbn = '{0}' AND SetteiKbn = '2'", kikbn)), ZaiZenshaNinzuData.M_ZaiZenshaNinzuRow())
             ninzu5zennen = 0
             ninzu4zennen = 0
             ninzu3zennen = 0
@@ -347,13 +347,13 @@ Public Class ZaiKbYoyakuGokiBSPLOutputCreateLogic
                 ' column for the chosen month is read; tsukisu13 equals tsukisu because of the
                 ' filter above.
                 If (nendo5Tsukisu13.Length <> 0) Then ninzu5zennen = NullReplace.NDec(nendo5Tsukisu13(0)("Tsuki13"))
-                If (nendo5Tsukisu13Tomaru.Length <> 0) Then ninzu4zennen = NullReplace.NDec(nendo5Tsukisu13Tomaru(0)("Tsuki13"))
-                If (nendo5Tsukisu13Yotaku.Length <> 0) Then ninzu3zennen = NullReplace.NDec(nendo5Tsukisu13Yotaku(0)("Tsuki13"))
+                If (nendo5Tsukisu13Eigyo.Length <> 0) Then ninzu4zennen = NullReplace.NDec(nendo5Tsukisu13Eigyo(0)("Tsuki13"))
+                If (nendo5Tsukisu13Seizo.Length <> 0) Then ninzu3zennen = NullReplace.NDec(nendo5Tsukisu13Seizo(0)("Tsuki13"))
                 '期首期末設定区分が「0」の場合かつ末日時の場合
             ElseIf kikbn = 1 Or outputStyleDataRow.KbYoyaku5kiZennnenOutput = "1" Then
                 If (nendo5Tsukisu13.Length <> 0) Then ninzu5zennen = NullReplace.NDec(nendo5Tsukisu13(0)("Tsuki" + tsukisu13.ToString()))
-                If (nendo5Tsukisu13Tomaru.Length <> 0) Then ninzu4zennen = NullReplace.NDec(nendo5Tsukisu13Tomaru(0)("Tsuki" + tsukisu13.ToString()))
-                If (nendo5Tsukisu13Yotaku.Length <> 0) Then ninzu3zennen = NullReplace.NDec(nendo5Tsukisu13Yotaku(0)("Tsuki" + tsukisu13.ToString()))
+                If (nendo5Tsukisu13Eigyo.Length <> 0) Then ninzu4zennen = NullReplace.NDec(nendo5Tsukisu13Eigyo(0)("Tsuki" + tsukisu13.ToString()))
+                If (nendo5Tsukisu13Seizo.Length <> 0) Then ninzu3zennen = NullReplace.NDec(nendo5Tsukisu13Seizo(0)("Tsuki" + tsukisu13.ToString()))
             End If
 
             ' The three SetteiKbn counts are added together. For example, 10 + 3 + 2 gives a
@@ -591,7 +591,7 @@ Public Class ZaiKbYoyakuGokiBSPLOutputCreateLogic
         ReDim mikanNaibuID(5)
 
         'DataRow()のあとGyorenbanの値を格納している
-        Dim kakinRow As System.Data.DataRow()
+        Dim gyoRenbanRows As System.Data.DataRow()
 
         Dim hantei As Boolean
 
@@ -603,7 +603,7 @@ Public Class ZaiKbYoyakuGokiBSPLOutputCreateLogic
             ' The GyoRenban is taken from the row at the current index.
             chohyoOrderExDataRowNN = CType(chohyoOrderExData.V_ZaiChohyoOrderEx.Select(String.Format("GyoRenban = {0} AND HyoKbn = 1 AND (KamokuShiyoKbn = 1 OR GokeiShiyoKbn = 1)", chohyoOrderExData.V_ZaiChohyoOrderEx(gyoRenban).GyoRenban), "GyoRenban ASC"), VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow())
             ' 科目科目ID重複行を取得
-            kakinRow = chohyoOrderExData.V_ZaiChohyoOrderEx.Select(String.Format("GyoRenban = {0}", chohyoOrderExData.V_ZaiChohyoOrderEx(gyoRenban).GyoRenban))
+            gyoRenbanRows = chohyoOrderExData.V_ZaiChohyoOrderEx.Select(String.Format("GyoRenban = {0}", chohyoOrderExData.V_ZaiChohyoOrderEx(gyoRenban).GyoRenban))
 
             ' One matching row makes a single kamoku or gokei line. Several matching rows make
             ' a line merged from several kamoku. None means nothing is printed for this row.
@@ -680,7 +680,7 @@ Public Class ZaiKbYoyakuGokiBSPLOutputCreateLogic
                 ' rows sit next to each other in the table. For example, with three rows for
                 ' GyoRenban 7 at indexes 6 to 8, the index becomes 8 here and Next moves it on
                 ' to 9.
-                gyoRenban += (kakinRow.Length - 1)
+                gyoRenban += (gyoRenbanRows.Length - 1)
 
             ElseIf (chohyoOrderExDataRowNN.Length > 1) Then
                 Dim tmpMikanRenban As String
@@ -795,7 +795,7 @@ Public Class ZaiKbYoyakuGokiBSPLOutputCreateLogic
                 ' The same skip as in the single-row case, past the other rows of this
                 ' GyoRenban. When no row matched (the Else branch below), there is no skip and
                 ' each row of that GyoRenban is visited in turn.
-                gyoRenban += (kakinRow.Length - 1)
+                gyoRenban += (gyoRenbanRows.Length - 1)
 
             Else
                 ' 該当するデータがなかった場合
@@ -1238,18 +1238,18 @@ Public Class ZaiKbYoyakuGokiBSPLOutputCreateLogic
 
             If hantei = True Then
                 YoyakuGokiBSPLMeisaiDataRow = yoyakuGokiBSPLMeisaiData.C_ZaiYoyakuGokiBSPLMeisai.NewC_ZaiYoyakuGokiBSPLMeisaiRow()
-                Dim kingakuNensei As Decimal
+                Dim kingakuKijunNen As Decimal
 
                 ' The index base year: "0" uses kingaku4 (kikbn 2), "1" kingaku3, "2"
                 ' kingaku2, and "3" kingaku1.
                 If (outputStyleDataRow.KbYoyaku5kiSuseiKijunNen = "0") Then
-                    kingakuNensei = kingaku4(gyoRenban)
+                    kingakuKijunNen = kingaku4(gyoRenban)
                 ElseIf (outputStyleDataRow.KbYoyaku5kiSuseiKijunNen = "1") Then
-                    kingakuNensei = kingaku3(gyoRenban)
+                    kingakuKijunNen = kingaku3(gyoRenban)
                 ElseIf (outputStyleDataRow.KbYoyaku5kiSuseiKijunNen = "2") Then
-                    kingakuNensei = kingaku2(gyoRenban)
+                    kingakuKijunNen = kingaku2(gyoRenban)
                 ElseIf (outputStyleDataRow.KbYoyaku5kiSuseiKijunNen = "3") Then
-                    kingakuNensei = kingaku1(gyoRenban)
+                    kingakuKijunNen = kingaku1(gyoRenban)
                 End If
 
 
@@ -1298,11 +1298,11 @@ Public Class ZaiKbYoyakuGokiBSPLOutputCreateLogic
                 End If
 
                 ' 指数１
-                If kingakuNensei <> 0 Then
+                If kingakuKijunNen <> 0 Then
                     ' Index against the base year, kept to two decimals and capped at 9999.99
                     ' once it reaches 10000. For example, 3,000,000 against a base of
                     ' 1,200,000 gives 250.00. When the base is zero, Susei1 is left unset.
-                    susei = kingaku1(gyoRenban) / kingakuNensei * 100
+                    susei = kingaku1(gyoRenban) / kingakuKijunNen * 100
                     If susei >= 10000 Then
                         susei = 9999.99D
                     End If
@@ -1319,8 +1319,8 @@ Public Class ZaiKbYoyakuGokiBSPLOutputCreateLogic
                 End If
 
                 ' 指数2
-                If kingakuNensei <> 0 Then
-                    susei = kingaku2(gyoRenban) / kingakuNensei * 100
+                If kingakuKijunNen <> 0 Then
+                    susei = kingaku2(gyoRenban) / kingakuKijunNen * 100
                     If susei >= 10000 Then
                         susei = 9999.99D
                     End If
@@ -1337,8 +1337,8 @@ Public Class ZaiKbYoyakuGokiBSPLOutputCreateLogic
                 End If
 
                 ' 指数3
-                If kingakuNensei <> 0 Then
-                    susei = kingaku3(gyoRenban) / kingakuNensei * 100
+                If kingakuKijunNen <> 0 Then
+                    susei = kingaku3(gyoRenban) / kingakuKijunNen * 100
                     If susei >= 10000 Then
                         susei = 9999.99D
                     End If
@@ -1355,8 +1355,8 @@ Public Class ZaiKbYoyakuGokiBSPLOutputCreateLogic
                 End If
 
                 ' 指数4
-                If kingakuNensei <> 0 Then
-                    susei = kingaku4(gyoRenban) / kingakuNensei * 100
+                If kingakuKijunNen <> 0 Then
+                    susei = kingaku4(gyoRenban) / kingakuKijunNen * 100
                     If susei >= 10000 Then
                         susei = 9999.99D
                     End If
@@ -1373,8 +1373,8 @@ Public Class ZaiKbYoyakuGokiBSPLOutputCreateLogic
                 End If
 
                 ' 指数5
-                If kingakuNensei <> 0 Then
-                    susei = kingaku5(gyoRenban) / kingakuNensei * 100
+                If kingakuKijunNen <> 0 Then
+                    susei = kingaku5(gyoRenban) / kingakuKijunNen * 100
                     If susei >= 10000 Then
                         susei = 9999.99D
                     End If
