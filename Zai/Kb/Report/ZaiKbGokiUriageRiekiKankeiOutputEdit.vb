@@ -53,35 +53,35 @@ Public Class ZaiKbGokiUriageRiekiKankeiOutputEdit
 
             Dim code As String
             Dim num As String
-            Dim shortKamoku As Decimal
-            Dim shortKamokus As String
-            Dim jodanhi_4kirokkokingaku_mae As Decimal
-            Dim jodanhi_4kirokkoSashihiki_mae As String
-            Dim shukin_mae As Decimal
-            Dim shukin_maes As String
-            Dim zstukin_mae As Decimal
-            Dim zstukin_maes As String
-            Dim hikaku As Decimal
-            Dim hikakus As String
-            Dim jodanhi_3kirokkokingaku_mae As Decimal
-            Dim jodanhi_3kirokkoSashihiki_mae As String
-            Dim shukin_mae_3 As Decimal
-            Dim shukin_maes_3 As String
-            Dim jodanhi_2kirokkokingaku As Decimal
-            Dim jodanhi_2kirokkoSashihiki As String
-            Dim shukin As Decimal
-            Dim shukins As String
-            Dim zstukin As Decimal
-            Dim zstukins As String
-            Dim jodanhi_1kirokkokingaku As Decimal
-            Dim jodanhi_1kirokkoSashihiki As String
-            Dim shukin_1 As Decimal
-            Dim shukin_1s As String
-            Dim zstukin_1 As Decimal
-            Dim zstukin_1s As String
+            Dim yonkiMaeUriageHi As Decimal
+            Dim yonkiMaeUriageHiText As String
+            Dim yonkiMaeKingaku As Decimal
+            Dim yonkiMaeKingakuText As String
+            Dim uriageHi As Decimal
+            Dim uriageHiText As String
+            Dim zennenHi As Decimal
+            Dim zennenHiText As String
+            Dim kingaku As Decimal
+            Dim kingakuText As String
+            Dim sankiMaeKingaku As Decimal
+            Dim sankiMaeKingakuText As String
+            Dim sankiMaeUriageHi As Decimal
+            Dim sankiMaeUriageHiText As String
+            Dim zenzenkiKingaku As Decimal
+            Dim zenzenkiKingakuText As String
+            Dim zenzenkiUriageHi As Decimal
+            Dim zenzenkiUriageHiText As String
+            Dim zenzenkiZennenHi As Decimal
+            Dim zenzenkiZennenHiText As String
+            Dim zennenKingaku As Decimal
+            Dim zennenKingakuText As String
+            Dim zenkiUriageHi As Decimal
+            Dim zenkiUriageHiText As String
+            Dim zenkiZennenHi As Decimal
+            Dim zenkiZennenHiText As String
             Dim conData() As CZaiKb2GokiUriageRiekiKankeiData.C_ZaiKb2GokiUriageRiekiKankeiRow
-            Dim ztuki As Decimal
-            Dim ztukis As String
+            Dim sankiMaeZennenHi As Decimal
+            Dim sankiMaeZennenHiText As String
             Dim i As Integer
             Dim j As Integer
             ' データ件数分印刷
@@ -156,47 +156,47 @@ Public Class ZaiKbGokiUriageRiekiKankeiOutputEdit
                 code = String.Empty
                 num = String.Empty
 
-                jodanhi_4kirokkokingaku_mae = Nothing
-                jodanhi_4kirokkoSashihiki_mae = String.Empty
+                yonkiMaeKingaku = Nothing
+                yonkiMaeKingakuText = String.Empty
 
-                jodanhi_3kirokkokingaku_mae = Nothing
-                jodanhi_3kirokkoSashihiki_mae = String.Empty
+                sankiMaeKingaku = Nothing
+                sankiMaeKingakuText = String.Empty
 
-                jodanhi_2kirokkokingaku = Nothing
-                jodanhi_2kirokkoSashihiki = String.Empty
+                zenzenkiKingaku = Nothing
+                zenzenkiKingakuText = String.Empty
 
-                jodanhi_1kirokkokingaku = Nothing
-                jodanhi_1kirokkoSashihiki = String.Empty
+                zennenKingaku = Nothing
+                zennenKingakuText = String.Empty
 
-                hikaku = Nothing
-                hikakus = String.Empty
+                kingaku = Nothing
+                kingakuText = String.Empty
 
-                shortKamoku = Nothing
-                shortKamokus = String.Empty
+                yonkiMaeUriageHi = Nothing
+                yonkiMaeUriageHiText = String.Empty
 
-                shukin_mae_3 = Nothing
-                shukin_maes_3 = String.Empty
+                sankiMaeUriageHi = Nothing
+                sankiMaeUriageHiText = String.Empty
 
-                shukin = Nothing
-                shukins = String.Empty
+                zenzenkiUriageHi = Nothing
+                zenzenkiUriageHiText = String.Empty
 
-                shukin_1 = Nothing
-                shukin_1s = String.Empty
+                zenkiUriageHi = Nothing
+                zenkiUriageHiText = String.Empty
 
-                shukin_mae = Nothing
-                shukin_maes = String.Empty
+                uriageHi = Nothing
+                uriageHiText = String.Empty
 
-                ztuki = Nothing
-                ztukis = String.Empty
+                sankiMaeZennenHi = Nothing
+                sankiMaeZennenHiText = String.Empty
 
-                zstukin = Nothing
-                zstukins = String.Empty
+                zenzenkiZennenHi = Nothing
+                zenzenkiZennenHiText = String.Empty
 
-                zstukin_1 = Nothing
-                zstukin_1s = String.Empty
+                zenkiZennenHi = Nothing
+                zenkiZennenHiText = String.Empty
 
-                zstukin_mae = Nothing
-                zstukin_maes = String.Empty
+                zennenHi = Nothing
+                zennenHiText = String.Empty
 
                 ' The empty filter selects every row, and sorting by KomokuShikibetsuID fixes
                 ' the print order. A row's slot is its position in that order, not its ID.
@@ -212,125 +212,125 @@ Public Class ZaiKbGokiUriageRiekiKankeiOutputEdit
 
                     ' Amounts are scaled to the style's unit before formatting. The length 19
                     ' equals the length of both amount masks.
-                    jodanhi_4kirokkokingaku_mae = common.ConvertTanniKingaku(conData(j).YonkiMaeKingaku, outputStyle.GokiTanniKbn)
+                    yonkiMaeKingaku = common.ConvertTanniKingaku(conData(j).YonkiMaeKingaku, outputStyle.GokiTanniKbn)
                     If code.Equals(String.Empty) Then
-                        jodanhi_4kirokkoSashihiki_mae = Strings.RSetFormat(jodanhi_4kirokkokingaku_mae, "###,###,###,###,###", 19, minusReplacement)
+                        yonkiMaeKingakuText = Strings.RSetFormat(yonkiMaeKingaku, "###,###,###,###,###", 19, minusReplacement)
                     Else
-                        jodanhi_4kirokkoSashihiki_mae = Strings.RSetFormat(jodanhi_4kirokkokingaku_mae, "###,###,###,###,##0", 19, minusReplacement)
+                        yonkiMaeKingakuText = Strings.RSetFormat(yonkiMaeKingaku, "###,###,###,###,##0", 19, minusReplacement)
                     End If
-                    report.Text("Kingaku1#" & num, jodanhi_4kirokkoSashihiki_mae)
+                    report.Text("Kingaku1#" & num, yonkiMaeKingakuText)
 
-                    shortKamoku = conData(j).YonkiMaeUriageHi
+                    yonkiMaeUriageHi = conData(j).YonkiMaeUriageHi
                     ' A ratio uses the mask without required digits when the line has no name
                     ' or the ratio is 0. Otherwise it prints two decimals with a leading zero
                     ' within 9 characters, so 0.5 becomes 0.50.
-                    If code.Equals(String.Empty) OrElse shortKamoku = 0 Then
-                        shortKamokus = Strings.RSetFormat(shortKamoku, "######.##", 9, minusReplacement)
+                    If code.Equals(String.Empty) OrElse yonkiMaeUriageHi = 0 Then
+                        yonkiMaeUriageHiText = Strings.RSetFormat(yonkiMaeUriageHi, "######.##", 9, minusReplacement)
                     Else
-                        shortKamokus = Strings.RSetFormat(shortKamoku, "#####0.00", 9, minusReplacement)
+                        yonkiMaeUriageHiText = Strings.RSetFormat(yonkiMaeUriageHi, "#####0.00", 9, minusReplacement)
                     End If
-                    report.Text("Uriagehi1#" & num, shortKamokus)
+                    report.Text("Uriagehi1#" & num, yonkiMaeUriageHiText)
 
-                    jodanhi_3kirokkokingaku_mae = common.ConvertTanniKingaku(conData(j).SankiMaeKingaku, outputStyle.GokiTanniKbn)
+                    sankiMaeKingaku = common.ConvertTanniKingaku(conData(j).SankiMaeKingaku, outputStyle.GokiTanniKbn)
                     If code.Equals(String.Empty) Then
-                        jodanhi_3kirokkoSashihiki_mae = Strings.RSetFormat(jodanhi_3kirokkokingaku_mae, "###,###,###,###,###", 19, minusReplacement)
+                        sankiMaeKingakuText = Strings.RSetFormat(sankiMaeKingaku, "###,###,###,###,###", 19, minusReplacement)
                     Else
-                        jodanhi_3kirokkoSashihiki_mae = Strings.RSetFormat(jodanhi_3kirokkokingaku_mae, "###,###,###,###,##0", 19, minusReplacement)
+                        sankiMaeKingakuText = Strings.RSetFormat(sankiMaeKingaku, "###,###,###,###,##0", 19, minusReplacement)
                     End If
-                    report.Text("Kingaku2#" & num, jodanhi_3kirokkoSashihiki_mae)
+                    report.Text("Kingaku2#" & num, sankiMaeKingakuText)
 
-                    shukin_mae_3 = conData(j).SankiMaeUriageHi
-                    If code.Equals(String.Empty) OrElse shukin_mae_3 = 0 Then
-                        shukin_maes_3 = Strings.RSetFormat(shukin_mae_3, "######.##", 9, minusReplacement)
+                    sankiMaeUriageHi = conData(j).SankiMaeUriageHi
+                    If code.Equals(String.Empty) OrElse sankiMaeUriageHi = 0 Then
+                        sankiMaeUriageHiText = Strings.RSetFormat(sankiMaeUriageHi, "######.##", 9, minusReplacement)
                     Else
-                        shukin_maes_3 = Strings.RSetFormat(shukin_mae_3, "#####0.00", 9, minusReplacement)
+                        sankiMaeUriageHiText = Strings.RSetFormat(sankiMaeUriageHi, "#####0.00", 9, minusReplacement)
                     End If
-                    report.Text("Uriagehi2#" & num, shukin_maes_3)
+                    report.Text("Uriagehi2#" & num, sankiMaeUriageHiText)
 
                     ' Prior-year ratios start at the second column. The oldest column has only
                     ' an amount and a sales ratio.
-                    ztuki = conData(j).SankiMaeZennenHi
-                    If code.Equals(String.Empty) OrElse ztuki = 0 Then
-                        ztukis = Strings.RSetFormat(ztuki, "######.##", 9, minusReplacement)
+                    sankiMaeZennenHi = conData(j).SankiMaeZennenHi
+                    If code.Equals(String.Empty) OrElse sankiMaeZennenHi = 0 Then
+                        sankiMaeZennenHiText = Strings.RSetFormat(sankiMaeZennenHi, "######.##", 9, minusReplacement)
                     Else
-                        ztukis = Strings.RSetFormat(ztuki, "#####0.00", 9, minusReplacement)
+                        sankiMaeZennenHiText = Strings.RSetFormat(sankiMaeZennenHi, "#####0.00", 9, minusReplacement)
                     End If
-                    report.Text("Zennnenhi2#" & num, ztukis)
+                    report.Text("Zennnenhi2#" & num, sankiMaeZennenHiText)
 
-                    jodanhi_2kirokkokingaku = common.ConvertTanniKingaku(conData(j).ZenzenkiKingaku, outputStyle.GokiTanniKbn)
+                    zenzenkiKingaku = common.ConvertTanniKingaku(conData(j).ZenzenkiKingaku, outputStyle.GokiTanniKbn)
                     If code.Equals(String.Empty) Then
-                        jodanhi_2kirokkoSashihiki = Strings.RSetFormat(jodanhi_2kirokkokingaku, "###,###,###,###,###", 19, minusReplacement)
+                        zenzenkiKingakuText = Strings.RSetFormat(zenzenkiKingaku, "###,###,###,###,###", 19, minusReplacement)
                     Else
-                        jodanhi_2kirokkoSashihiki = Strings.RSetFormat(jodanhi_2kirokkokingaku, "###,###,###,###,##0", 19, minusReplacement)
+                        zenzenkiKingakuText = Strings.RSetFormat(zenzenkiKingaku, "###,###,###,###,##0", 19, minusReplacement)
                     End If
-                    report.Text("Kingaku3#" & num, jodanhi_2kirokkoSashihiki)
+                    report.Text("Kingaku3#" & num, zenzenkiKingakuText)
 
-                    shukin = conData(j).ZenzenkiUriageHi
-                    If code.Equals(String.Empty) OrElse shukin = 0 Then
-                        shukins = Strings.RSetFormat(shukin, "######.##", 9, minusReplacement)
+                    zenzenkiUriageHi = conData(j).ZenzenkiUriageHi
+                    If code.Equals(String.Empty) OrElse zenzenkiUriageHi = 0 Then
+                        zenzenkiUriageHiText = Strings.RSetFormat(zenzenkiUriageHi, "######.##", 9, minusReplacement)
                     Else
-                        shukins = Strings.RSetFormat(shukin, "#####0.00", 9, minusReplacement)
+                        zenzenkiUriageHiText = Strings.RSetFormat(zenzenkiUriageHi, "#####0.00", 9, minusReplacement)
                     End If
-                    report.Text("Uriagehi3#" & num, shukins)
+                    report.Text("Uriagehi3#" & num, zenzenkiUriageHiText)
 
-                    zstukin = conData(j).ZenzenkiZennenHi
-                    If code.Equals(String.Empty) OrElse zstukin = 0 Then
-                        zstukins = Strings.RSetFormat(zstukin, "######.##", 9, minusReplacement)
+                    zenzenkiZennenHi = conData(j).ZenzenkiZennenHi
+                    If code.Equals(String.Empty) OrElse zenzenkiZennenHi = 0 Then
+                        zenzenkiZennenHiText = Strings.RSetFormat(zenzenkiZennenHi, "######.##", 9, minusReplacement)
                     Else
-                        zstukins = Strings.RSetFormat(zstukin, "#####0.00", 9, minusReplacement)
+                        zenzenkiZennenHiText = Strings.RSetFormat(zenzenkiZennenHi, "#####0.00", 9, minusReplacement)
                     End If
-                    report.Text("Zennnenhi3#" & num, zstukins)
+                    report.Text("Zennnenhi3#" & num, zenzenkiZennenHiText)
 
                     ' Fourth column: the amount comes from ZennenKingaku, and the ratios come
                     ' from ZenkiUriageHi and ZenkiZennenHi.
-                    jodanhi_1kirokkokingaku = common.ConvertTanniKingaku(conData(j).ZennenKingaku, outputStyle.GokiTanniKbn)
+                    zennenKingaku = common.ConvertTanniKingaku(conData(j).ZennenKingaku, outputStyle.GokiTanniKbn)
                     If code.Equals(String.Empty) Then
-                        jodanhi_1kirokkoSashihiki = Strings.RSetFormat(jodanhi_1kirokkokingaku, "###,###,###,###,###", 19, minusReplacement)
+                        zennenKingakuText = Strings.RSetFormat(zennenKingaku, "###,###,###,###,###", 19, minusReplacement)
                     Else
-                        jodanhi_1kirokkoSashihiki = Strings.RSetFormat(jodanhi_1kirokkokingaku, "###,###,###,###,##0", 19, minusReplacement)
+                        zennenKingakuText = Strings.RSetFormat(zennenKingaku, "###,###,###,###,##0", 19, minusReplacement)
                     End If
-                    report.Text("Kingaku4#" & num, jodanhi_1kirokkoSashihiki)
+                    report.Text("Kingaku4#" & num, zennenKingakuText)
 
-                    shukin_1 = conData(j).ZenkiUriageHi
-                    If code.Equals(String.Empty) OrElse shukin_1 = 0 Then
-                        shukin_1s = Strings.RSetFormat(shukin_1, "######.##", 9, minusReplacement)
+                    zenkiUriageHi = conData(j).ZenkiUriageHi
+                    If code.Equals(String.Empty) OrElse zenkiUriageHi = 0 Then
+                        zenkiUriageHiText = Strings.RSetFormat(zenkiUriageHi, "######.##", 9, minusReplacement)
                     Else
-                        shukin_1s = Strings.RSetFormat(shukin_1, "#####0.00", 9, minusReplacement)
+                        zenkiUriageHiText = Strings.RSetFormat(zenkiUriageHi, "#####0.00", 9, minusReplacement)
                     End If
-                    report.Text("Uriagehi4#" & num, shukin_1s)
+                    report.Text("Uriagehi4#" & num, zenkiUriageHiText)
 
-                    zstukin_1 = conData(j).ZenkiZennenHi
-                    If code.Equals(String.Empty) OrElse zstukin_1 = 0 Then
-                        zstukin_1s = Strings.RSetFormat(zstukin_1, "######.##", 9, minusReplacement)
+                    zenkiZennenHi = conData(j).ZenkiZennenHi
+                    If code.Equals(String.Empty) OrElse zenkiZennenHi = 0 Then
+                        zenkiZennenHiText = Strings.RSetFormat(zenkiZennenHi, "######.##", 9, minusReplacement)
                     Else
-                        zstukin_1s = Strings.RSetFormat(zstukin_1, "#####0.00", 9, minusReplacement)
+                        zenkiZennenHiText = Strings.RSetFormat(zenkiZennenHi, "#####0.00", 9, minusReplacement)
                     End If
-                    report.Text("Zennnenhi4#" & num, zstukin_1s)
+                    report.Text("Zennnenhi4#" & num, zenkiZennenHiText)
 
                     ' The fifth column holds the current period's Kingaku, UriageHi and
                     ' ZennenHi.
-                    hikaku = common.ConvertTanniKingaku(conData(j).Kingaku, outputStyle.GokiTanniKbn)
+                    kingaku = common.ConvertTanniKingaku(conData(j).Kingaku, outputStyle.GokiTanniKbn)
                     If code.Equals(String.Empty) Then
-                        hikakus = Strings.RSetFormat(hikaku, "###,###,###,###,###", 19, minusReplacement)
+                        kingakuText = Strings.RSetFormat(kingaku, "###,###,###,###,###", 19, minusReplacement)
                     Else
-                        hikakus = Strings.RSetFormat(hikaku, "###,###,###,###,##0", 19, minusReplacement)
+                        kingakuText = Strings.RSetFormat(kingaku, "###,###,###,###,##0", 19, minusReplacement)
                     End If
-                    report.Text("Kingaku5#" & num, hikakus)
+                    report.Text("Kingaku5#" & num, kingakuText)
 
-                    shukin_mae = conData(j).UriageHi
-                    If code.Equals(String.Empty) OrElse shukin_mae = 0 Then
-                        shukin_maes = Strings.RSetFormat(shukin_mae, "######.##", 9, minusReplacement)
+                    uriageHi = conData(j).UriageHi
+                    If code.Equals(String.Empty) OrElse uriageHi = 0 Then
+                        uriageHiText = Strings.RSetFormat(uriageHi, "######.##", 9, minusReplacement)
                     Else
-                        shukin_maes = Strings.RSetFormat(shukin_mae, "#####0.00", 9, minusReplacement)
+                        uriageHiText = Strings.RSetFormat(uriageHi, "#####0.00", 9, minusReplacement)
                     End If
-                    report.Text("Uriagehi5#" & num, shukin_maes)
-                    zstukin_mae = conData(j).ZennenHi
-                    If code.Equals(String.Empty) OrElse zstukin_mae = 0 Then
-                        zstukin_maes = Strings.RSetFormat(zstukin_mae, "######.##", 9, minusReplacement)
+                    report.Text("Uriagehi5#" & num, uriageHiText)
+                    zennenHi = conData(j).ZennenHi
+                    If code.Equals(String.Empty) OrElse zennenHi = 0 Then
+                        zennenHiText = Strings.RSetFormat(zennenHi, "######.##", 9, minusReplacement)
                     Else
-                        zstukin_maes = Strings.RSetFormat(zstukin_mae, "#####0.00", 9, minusReplacement)
+                        zennenHiText = Strings.RSetFormat(zennenHi, "#####0.00", 9, minusReplacement)
                     End If
-                    report.Text("Zennnenhi5#" & num, zstukin_maes)
+                    report.Text("Zennnenhi5#" & num, zennenHiText)
                 Next
 
                 ' フォームを閉じる
