@@ -445,12 +445,12 @@ Public Class ZaiKbHikakuSonnekiBunkitenOutputEdit
         Dim shikibetuID_KYU As Decimal = 0
         Dim kessanZenkiKingaku As Decimal
         Dim kessanZenkiKingakuText As String = String.Empty
-        Dim kessanZenkiKingakuZoukaHi As Decimal
-        Dim kessanZenkiKingakuZoukaHiText As String = String.Empty
+        Dim kessanZenkiKingakuUriageHi As Decimal
+        Dim kessanZenkiKingakuUriageHiText As String = String.Empty
         Dim kessanTokiKingaku As Decimal
         Dim kessanTokiKingakuText As String = String.Empty
-        Dim kessanTokiKingakuZoukaHi As Decimal
-        Dim kessanTokiKingakuZoukaHiText As String = String.Empty
+        Dim kessanTokiKingakuUriageHi As Decimal
+        Dim kessanTokiKingakuUriageHiText As String = String.Empty
         Dim kessanZenkihiZougenGaku As Decimal
         Dim kessanZenkihiZougenGakuText As String = String.Empty
         Dim kessanZenkihiNobiRitsu As Decimal
@@ -471,15 +471,15 @@ Public Class ZaiKbHikakuSonnekiBunkitenOutputEdit
             '2014/06/23 INQUIRY[189]
             report.Text("Kingaku1" + "#" + TargetNO, kessanZenkiKingakuText)
             '前期売上高比率
-            kessanZenkiKingakuZoukaHi = hikakuSonnekiBunkitenRows(i).KessanZenkiKingakuUriageHi
+            kessanZenkiKingakuUriageHi = hikakuSonnekiBunkitenRows(i).KessanZenkiKingakuUriageHi
             ' Ratios are not unit-converted. Zero gets the all-optional pattern and any other
             ' value the two-decimal pattern, as in the monthly layout.
-            If kessanZenkiKingakuZoukaHi = 0 Then
-                kessanZenkiKingakuZoukaHiText = Strings.RSetFormat(kessanZenkiKingakuZoukaHi, "######.##", 9, isOpen)
+            If kessanZenkiKingakuUriageHi = 0 Then
+                kessanZenkiKingakuUriageHiText = Strings.RSetFormat(kessanZenkiKingakuUriageHi, "######.##", 9, isOpen)
             Else
-                kessanZenkiKingakuZoukaHiText = Strings.RSetFormat(kessanZenkiKingakuZoukaHi, "#####0.00", 9, isOpen)
+                kessanZenkiKingakuUriageHiText = Strings.RSetFormat(kessanZenkiKingakuUriageHi, "#####0.00", 9, isOpen)
             End If
-            report.Text("Uriagehi1" + "#" + TargetNO, kessanZenkiKingakuZoukaHiText)
+            report.Text("Uriagehi1" + "#" + TargetNO, kessanZenkiKingakuUriageHiText)
 
             '2014/05/01 INQUIRY[053] C001への対応
             kessanTokiKingaku = kbReportCommon.ConvertTanniKingaku(hikakuSonnekiBunkitenRows(i).KessanTokiKingaku, tanniKbn)
@@ -488,13 +488,13 @@ Public Class ZaiKbHikakuSonnekiBunkitenOutputEdit
             '2014/06/23 INQUIRY[189]
             report.Text("Kingaku2" + "#" + TargetNO, kessanTokiKingakuText)
             '当期売上高比率
-            kessanTokiKingakuZoukaHi = hikakuSonnekiBunkitenRows(i).KessanTokiKingakuUriageHi
-            If kessanTokiKingakuZoukaHi = 0 Then
-                kessanTokiKingakuZoukaHiText = Strings.RSetFormat(kessanTokiKingakuZoukaHi, "######.##", 9, isOpen)
+            kessanTokiKingakuUriageHi = hikakuSonnekiBunkitenRows(i).KessanTokiKingakuUriageHi
+            If kessanTokiKingakuUriageHi = 0 Then
+                kessanTokiKingakuUriageHiText = Strings.RSetFormat(kessanTokiKingakuUriageHi, "######.##", 9, isOpen)
             Else
-                kessanTokiKingakuZoukaHiText = Strings.RSetFormat(kessanTokiKingakuZoukaHi, "#####0.00", 9, isOpen)
+                kessanTokiKingakuUriageHiText = Strings.RSetFormat(kessanTokiKingakuUriageHi, "#####0.00", 9, isOpen)
             End If
-            report.Text("Uriagehi2" + "#" + TargetNO, kessanTokiKingakuZoukaHiText)
+            report.Text("Uriagehi2" + "#" + TargetNO, kessanTokiKingakuUriageHiText)
             '2014/05/01 INQUIRY[053] C001への対応
             kessanZenkihiZougenGaku = kbReportCommon.ConvertTanniKingaku(hikakuSonnekiBunkitenRows(i).KessanZenkiHiZogenGaku, tanniKbn)
             '2014/06/23 INQUIRY[189]
