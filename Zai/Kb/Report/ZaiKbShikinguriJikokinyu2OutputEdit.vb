@@ -104,9 +104,9 @@ Public Class ZaiKbShikinguriJikokinyu2OutputEdit
 				'--------次期自己勘定資金交付データの印刷----------
 
 				'自己勘定資金交付の２行目～次期自己勘定資金交付データの印刷
-				For consolidatedRowCnt As Integer = 0 To reportData.JikokinyuShikintsukaimichi2MeisaiDs(shikinguri2HeaderRowCnt).C_ZaiJikokinyuShikintsukaimichi2Meisai.Count - 1
+				For jikokinyuRowCnt As Integer = 0 To reportData.JikokinyuShikintsukaimichi2MeisaiDs(shikinguri2HeaderRowCnt).C_ZaiJikokinyuShikintsukaimichi2Meisai.Count - 1
 
-					jikokinyuRow = jikokinyu(shikinguri2HeaderRowCnt).C_ZaiJikokinyuShikintsukaimichi2Meisai(consolidatedRowCnt)
+					jikokinyuRow = jikokinyu(shikinguri2HeaderRowCnt).C_ZaiJikokinyuShikintsukaimichi2Meisai(jikokinyuRowCnt)
 					' retsuKbn and komokuNumber are shared by all three sections and are
 					' reassigned from each row before use.
 					retsuKbn = jikokinyuRow.RetsuKbn
