@@ -37,7 +37,7 @@ Public Class frmZaiKbLocalBenchmarkOutput
         Dim v_ListSheet As Integer
         Dim v_Progress As JalnorexProgressDialog = Nothing
         Dim v_FileName As String
-        Dim v_BountyHyoKbn As String
+        Dim v_KessanShiwakeKbn As String
         Dim v_KbLocalBenchmarkEditData As ZaiKbLocalBenchmarkResultData
 
         Try
@@ -64,14 +64,14 @@ Public Class frmZaiKbLocalBenchmarkOutput
 
             ' The "含む" button maps to "0" and "含まない" maps to "1".
             If Me.optKessanShiwake0.Checked = True Then
-                v_BountyHyoKbn = "0"
+                v_KessanShiwakeKbn = "0"
             Else
-                v_BountyHyoKbn = "1"
+                v_KessanShiwakeKbn = "1"
             End If
 
             ' The report data is built before the save path is asked for, so cancelling the dialog
             ' throws the built data away.
-            v_KbLocalBenchmarkEditData = New ZaiKbLocalBenchmarkOutputCreateLogicGW().CreateReportData(UserContext, Me.uclOutputMonth.GetTsukisu(), v_BountyHyoKbn)
+            v_KbLocalBenchmarkEditData = New ZaiKbLocalBenchmarkOutputCreateLogicGW().CreateReportData(UserContext, Me.uclOutputMonth.GetTsukisu(), v_KessanShiwakeKbn)
 
             ' プログレス表示のOFF
             Me.CloseProgress()
