@@ -507,13 +507,13 @@ Public Class frmZaiKcErrorList
 
             '③対象伝票
             '④仕訳検索結果情報
-            Dim csinsd As New CZaiShiwakeSearchKekkaInfoData
+            Dim shiwakeSearchKekkaInfoData As New CZaiShiwakeSearchKekkaInfoData
             ' Collects every row of the selected pattern, not just the clicked row, into the
             ' search result passed to journal input.
             For Each row As CZaiShiwakeErrorListMeisaiData.C_ZaiShiwakeErrorListMeisaiRow In Me.m_CZaiShiwakeErrorListMeisaiData.C_ZaiShiwakeErrorListMeisai.Rows
                 If row.SearchPatternSerialNumber = SelectSearchPatternSerialNumber Then
                     Dim returnrow As CZaiShiwakeSearchKekkaInfoData.C_ZaiShiwakeSearchKekkaInfoRow
-                    returnrow = csinsd.C_ZaiShiwakeSearchKekkaInfo.NewC_ZaiShiwakeSearchKekkaInfoRow
+                    returnrow = shiwakeSearchKekkaInfoData.C_ZaiShiwakeSearchKekkaInfo.NewC_ZaiShiwakeSearchKekkaInfoRow
                     returnrow.JimushoID = UserContext.JimushoID
                     returnrow.NaibuID = UserContext.Komonsaki.NaibuID
                     For colIndex As Integer = 0 To returnrow.ItemArray.Length - 1
@@ -523,7 +523,7 @@ Public Class frmZaiKcErrorList
                         If columnName.Equals(ColumnJimushoID) OrElse columnName.Equals(ColumnNaibuID) Then Continue For
                         returnrow(columnName) = row(columnName)
                     Next
-                    csinsd.C_ZaiShiwakeSearchKekkaInfo.AddC_ZaiShiwakeSearchKekkaInfoRow(returnrow)
+                    shiwakeSearchKekkaInfoData.C_ZaiShiwakeSearchKekkaInfo.AddC_ZaiShiwakeSearchKekkaInfoRow(returnrow)
                 End If
             Next
 
@@ -606,7 +606,7 @@ Public Class frmZaiKcErrorList
             Framework.Library.InstanceUtil.SetInstanceProperty(Me.NikkichoInputHolder, PropertyFromTsuki, fromTsuki)
             Framework.Library.InstanceUtil.SetInstanceProperty(Me.NikkichoInputHolder, PropertyToTsuki, toTsuki)
             Framework.Library.InstanceUtil.SetInstanceProperty(Me.NikkichoInputHolder, PropertySeletedDenpyoID, errorListRowData.NShiwakeSerialNumber)
-            Framework.Library.InstanceUtil.SetInstanceProperty(Me.NikkichoInputHolder, PropertyShiwakeSearchKekkaInfoData, csinsd)
+            Framework.Library.InstanceUtil.SetInstanceProperty(Me.NikkichoInputHolder, PropertyShiwakeSearchKekkaInfoData, shiwakeSearchKekkaInfoData)
 
 
             ' Replaces the error list holder in the base holder; the form keeps using its own
