@@ -427,16 +427,16 @@ Public Class frmZaiKcKazeiShiireOyobiKazeiKamotsu
         ' The table is Nothing before the first bind and while BindData rebuilds the grid. The
         ' result is then an empty string.
         If Me.KazeiMeisaiData IsNot Nothing Then
-            Dim kazeiShiiredrillKblRow As DataRow
+            Dim kazeiMeisaiRow As DataRow
 
             ' The grid row index is used directly as the table row index. This holds because
             ' SetMeisaiDataToGrid writes rows in table order starting at 0. An index past the last
             ' row throws IndexOutOfRangeException.
-            kazeiShiiredrillKblRow = Me.KazeiMeisaiData.Rows(rowIndex)
+            kazeiMeisaiRow = Me.KazeiMeisaiData.Rows(rowIndex)
 
             ' DirectCast from the boxed cell value succeeds only when the cell holds the enum's
             ' underlying type. DBNull or another numeric type throws InvalidCastException.
-            filterExpression = Me.GetDrillDownFilterString(columnIndex, rowIndex, DirectCast(kazeiShiiredrillKblRow(DataColumnKazeiMeisaiShiireKamotsuKbn), ZaiShConst.ShiireKamotsuKbn))
+            filterExpression = Me.GetDrillDownFilterString(columnIndex, rowIndex, DirectCast(kazeiMeisaiRow(DataColumnKazeiMeisaiShiireKamotsuKbn), ZaiShConst.ShiireKamotsuKbn))
         End If
 
         Return filterExpression
@@ -822,11 +822,11 @@ Public Class frmZaiKcKazeiShiireOyobiKazeiKamotsu
         '//禁則ループ排除 #15983 2010.07.02 End
 
         'Sort順を降順に変更
-        Dim Irabe As String = "ZeiritsuKbn DESC"
+        Dim sortOrder As String = "ZeiritsuKbn DESC"
 
         ' An empty filter returns every row, here sorted by ZeiritsuKbn descending. The order only
         ' decides which rate appears on which line. The grand totals do not depend on it.
-        For Each row As DataRow In goukeiData.Select(String.Empty, Irabe)
+        For Each row As DataRow In goukeiData.Select(String.Empty, sortOrder)
 
             kazeiZeiritsu = String.Empty
 
