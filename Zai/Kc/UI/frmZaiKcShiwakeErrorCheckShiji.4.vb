@@ -306,7 +306,7 @@ Partial Public Class frmZaiKcShiwakeErrorCheckShiji
         Try
 
             Dim firstDr As ZaiShiwakeErrCheckData.M_ZaiShiwakeErrCheckRow
-            Dim secondeDr As ZaiShiwakeErrCheckData.M_ZaiShiwakeErrCheckRow
+            Dim secondDr As ZaiShiwakeErrCheckData.M_ZaiShiwakeErrCheckRow
 
             Dim firstRowIndex As Integer = 0
             Dim secondRowIndex As Integer = 0
@@ -323,116 +323,116 @@ Partial Public Class frmZaiKcShiwakeErrorCheckShiji
 
             '入れ替え先の行を格納するためのデータロウを追加
             firstDr = m_ZaiShiwakeErrCheckData.M_ZaiShiwakeErrCheck(firstRowIndex)
-            secondeDr = m_ZaiShiwakeErrCheckData.M_ZaiShiwakeErrCheck(secondRowIndex)
+            secondDr = m_ZaiShiwakeErrCheckData.M_ZaiShiwakeErrCheck(secondRowIndex)
 
             '入れ替え用のテーブル
             uDr = m_ZaiShiwakeErrCheckData.M_ZaiShiwakeErrCheck.NewM_ZaiShiwakeErrCheckRow
 
-            uDr.JimushoID = secondeDr.JimushoID
-            uDr.NaibuID = secondeDr.NaibuID
-            uDr.SerialNumber = secondeDr.SerialNumber
-            uDr.JikkoKbn = secondeDr.JikkoKbn
-            uDr.SearchPatternName = secondeDr.SearchPatternName
-            uDr.KariKamokuNaibuIDFrom = secondeDr.KariKamokuNaibuIDFrom
-            uDr.KariHojoNaibuIDFrom = secondeDr.KariHojoNaibuIDFrom
-            uDr.KariKamokuNaibuIDTo = secondeDr.KariKamokuNaibuIDTo
-            uDr.KariHojoNaibuIDTo = secondeDr.KariHojoNaibuIDTo
-            uDr.KariRonriKbn = secondeDr.KariRonriKbn
-            uDr.KashiKamokuNaibuIDFrom = secondeDr.KashiKamokuNaibuIDFrom
-            uDr.KashiHojoNaibuIDFrom = secondeDr.KashiHojoNaibuIDFrom
-            uDr.KashiKamokuNaibuIDTo = secondeDr.KashiKamokuNaibuIDTo
-            uDr.KashiHojoNaibuIDTo = secondeDr.KashiHojoNaibuIDTo
-            uDr.KessanShiwakeKbn = secondeDr.KessanShiwakeKbn
-            uDr.DenpyoNumberFrom = secondeDr.DenpyoNumberFrom
-            uDr.DenpyoNumberTo = secondeDr.DenpyoNumberTo
-            uDr.NKingakuFrom = secondeDr.NKingakuFrom
-            uDr.NKingakuTo = secondeDr.NKingakuTo
-            uDr.Tekiyo1 = secondeDr.Tekiyo1
-            uDr.Tekiyo2 = secondeDr.Tekiyo2
-            uDr.Tekiyo3 = secondeDr.Tekiyo3
-            uDr.TekiyoRonriKbn = secondeDr.TekiyoRonriKbn
-            uDr.BumonKariKashiKbn = secondeDr.BumonKariKashiKbn
-            uDr.BumonNaibuIDFrom = secondeDr.BumonNaibuIDFrom
-            uDr.BumonNaibuIDTo = secondeDr.BumonNaibuIDTo
-            uDr.InputKariKashiKbn = secondeDr.InputKariKashiKbn
-            uDr.InputMatchKbn = secondeDr.InputMatchKbn
-            uDr.NInputKbn = secondeDr.NInputKbn
-            uDr.ZeiritsuKariKashiKbn = secondeDr.ZeiritsuKariKashiKbn
-            uDr.ZeiritsuMatchKbn = secondeDr.ZeiritsuMatchKbn
-            uDr.ZeiritsuKbn = secondeDr.ZeiritsuKbn
-            uDr.KazeiKariKashiKbn = secondeDr.KazeiKariKashiKbn
-            uDr.KazeiMatchKbn = secondeDr.KazeiMatchKbn
-            uDr.KazeiKbnFrom = secondeDr.KazeiKbnFrom
-            uDr.KazeiKbnTo = secondeDr.KazeiKbnTo
-            uDr.SeikyuKariKashiKbn = secondeDr.SeikyuKariKashiKbn
-            uDr.SeikyuMatchKbn = secondeDr.SeikyuMatchKbn
-            uDr.NSeikyuKbn = secondeDr.NSeikyuKbn
-            uDr.ZeikomiSanmanKbn = secondeDr.ZeikomiSanmanKbn
-            uDr.KakuninMarkNaibuID = secondeDr.KakuninMarkNaibuID
-            uDr.NFusenColorKbn = secondeDr.NFusenColorKbn
-            uDr.FusenText = secondeDr.FusenText
-            uDr.NaibuTorihikiKbn = secondeDr.NaibuTorihikiKbn
-            uDr.DeleteKbn = secondeDr.DeleteKbn
-            uDr.SortNumber = secondeDr.SortNumber
+            uDr.JimushoID = secondDr.JimushoID
+            uDr.NaibuID = secondDr.NaibuID
+            uDr.SerialNumber = secondDr.SerialNumber
+            uDr.JikkoKbn = secondDr.JikkoKbn
+            uDr.SearchPatternName = secondDr.SearchPatternName
+            uDr.KariKamokuNaibuIDFrom = secondDr.KariKamokuNaibuIDFrom
+            uDr.KariHojoNaibuIDFrom = secondDr.KariHojoNaibuIDFrom
+            uDr.KariKamokuNaibuIDTo = secondDr.KariKamokuNaibuIDTo
+            uDr.KariHojoNaibuIDTo = secondDr.KariHojoNaibuIDTo
+            uDr.KariRonriKbn = secondDr.KariRonriKbn
+            uDr.KashiKamokuNaibuIDFrom = secondDr.KashiKamokuNaibuIDFrom
+            uDr.KashiHojoNaibuIDFrom = secondDr.KashiHojoNaibuIDFrom
+            uDr.KashiKamokuNaibuIDTo = secondDr.KashiKamokuNaibuIDTo
+            uDr.KashiHojoNaibuIDTo = secondDr.KashiHojoNaibuIDTo
+            uDr.KessanShiwakeKbn = secondDr.KessanShiwakeKbn
+            uDr.DenpyoNumberFrom = secondDr.DenpyoNumberFrom
+            uDr.DenpyoNumberTo = secondDr.DenpyoNumberTo
+            uDr.NKingakuFrom = secondDr.NKingakuFrom
+            uDr.NKingakuTo = secondDr.NKingakuTo
+            uDr.Tekiyo1 = secondDr.Tekiyo1
+            uDr.Tekiyo2 = secondDr.Tekiyo2
+            uDr.Tekiyo3 = secondDr.Tekiyo3
+            uDr.TekiyoRonriKbn = secondDr.TekiyoRonriKbn
+            uDr.BumonKariKashiKbn = secondDr.BumonKariKashiKbn
+            uDr.BumonNaibuIDFrom = secondDr.BumonNaibuIDFrom
+            uDr.BumonNaibuIDTo = secondDr.BumonNaibuIDTo
+            uDr.InputKariKashiKbn = secondDr.InputKariKashiKbn
+            uDr.InputMatchKbn = secondDr.InputMatchKbn
+            uDr.NInputKbn = secondDr.NInputKbn
+            uDr.ZeiritsuKariKashiKbn = secondDr.ZeiritsuKariKashiKbn
+            uDr.ZeiritsuMatchKbn = secondDr.ZeiritsuMatchKbn
+            uDr.ZeiritsuKbn = secondDr.ZeiritsuKbn
+            uDr.KazeiKariKashiKbn = secondDr.KazeiKariKashiKbn
+            uDr.KazeiMatchKbn = secondDr.KazeiMatchKbn
+            uDr.KazeiKbnFrom = secondDr.KazeiKbnFrom
+            uDr.KazeiKbnTo = secondDr.KazeiKbnTo
+            uDr.SeikyuKariKashiKbn = secondDr.SeikyuKariKashiKbn
+            uDr.SeikyuMatchKbn = secondDr.SeikyuMatchKbn
+            uDr.NSeikyuKbn = secondDr.NSeikyuKbn
+            uDr.ZeikomiSanmanKbn = secondDr.ZeikomiSanmanKbn
+            uDr.KakuninMarkNaibuID = secondDr.KakuninMarkNaibuID
+            uDr.NFusenColorKbn = secondDr.NFusenColorKbn
+            uDr.FusenText = secondDr.FusenText
+            uDr.NaibuTorihikiKbn = secondDr.NaibuTorihikiKbn
+            uDr.DeleteKbn = secondDr.DeleteKbn
+            uDr.SortNumber = secondDr.SortNumber
 
             firstSerialNumber = firstDr.SerialNumber
-            secondSerialNumber = secondeDr.SerialNumber
+            secondSerialNumber = secondDr.SerialNumber
 
             ' JimushoID and NaibuID move with the content, so the identifiers travel with the
             ' pattern.
-            secondeDr.JimushoID = firstDr.JimushoID
-            secondeDr.NaibuID = firstDr.NaibuID
+            secondDr.JimushoID = firstDr.JimushoID
+            secondDr.NaibuID = firstDr.NaibuID
 
             ' Debug.WriteLine runs only in builds where DEBUG is defined.
             Debug.WriteLine("シリアルナンバー入れ替え前[firstSerialNumber:" + firstSerialNumber.ToString + "][secondSerialNumber:" + secondSerialNumber.ToString + "] ")
 
-            secondeDr.SerialNumber = -1
+            secondDr.SerialNumber = -1
 
-            secondeDr.JikkoKbn = firstDr.JikkoKbn
-            secondeDr.SearchPatternName = firstDr.SearchPatternName
-            secondeDr.KariKamokuNaibuIDFrom = firstDr.KariKamokuNaibuIDFrom
-            secondeDr.KariHojoNaibuIDFrom = firstDr.KariHojoNaibuIDFrom
-            secondeDr.KariKamokuNaibuIDTo = firstDr.KariKamokuNaibuIDTo
-            secondeDr.KariHojoNaibuIDTo = firstDr.KariHojoNaibuIDTo
-            secondeDr.KariRonriKbn = firstDr.KariRonriKbn
-            secondeDr.KashiKamokuNaibuIDFrom = firstDr.KashiKamokuNaibuIDFrom
-            secondeDr.KashiHojoNaibuIDFrom = firstDr.KashiHojoNaibuIDFrom
-            secondeDr.KashiKamokuNaibuIDTo = firstDr.KashiKamokuNaibuIDTo
-            secondeDr.KashiHojoNaibuIDTo = firstDr.KashiHojoNaibuIDTo
-            secondeDr.KessanShiwakeKbn = firstDr.KessanShiwakeKbn
-            secondeDr.DenpyoNumberFrom = firstDr.DenpyoNumberFrom
-            secondeDr.DenpyoNumberTo = firstDr.DenpyoNumberTo
-            secondeDr.NKingakuFrom = firstDr.NKingakuFrom
-            secondeDr.NKingakuTo = firstDr.NKingakuTo
-            secondeDr.Tekiyo1 = firstDr.Tekiyo1
-            secondeDr.Tekiyo2 = firstDr.Tekiyo2
-            secondeDr.Tekiyo3 = firstDr.Tekiyo3
-            secondeDr.TekiyoRonriKbn = firstDr.TekiyoRonriKbn
-            secondeDr.BumonKariKashiKbn = firstDr.BumonKariKashiKbn
-            secondeDr.BumonNaibuIDFrom = firstDr.BumonNaibuIDFrom
-            secondeDr.BumonNaibuIDTo = firstDr.BumonNaibuIDTo
-            secondeDr.InputKariKashiKbn = firstDr.InputKariKashiKbn
-            secondeDr.InputMatchKbn = firstDr.InputMatchKbn
-            secondeDr.NInputKbn = firstDr.NInputKbn
-            secondeDr.ZeiritsuKariKashiKbn = firstDr.ZeiritsuKariKashiKbn
-            secondeDr.ZeiritsuMatchKbn = firstDr.ZeiritsuMatchKbn
-            secondeDr.ZeiritsuKbn = firstDr.ZeiritsuKbn
-            secondeDr.KazeiKariKashiKbn = firstDr.KazeiKariKashiKbn
-            secondeDr.KazeiMatchKbn = firstDr.KazeiMatchKbn
-            secondeDr.KazeiKbnFrom = firstDr.KazeiKbnFrom
-            secondeDr.KazeiKbnTo = firstDr.KazeiKbnTo
-            secondeDr.SeikyuKariKashiKbn = firstDr.SeikyuKariKashiKbn
-            secondeDr.SeikyuMatchKbn = firstDr.SeikyuMatchKbn
-            secondeDr.NSeikyuKbn = firstDr.NSeikyuKbn
-            secondeDr.ZeikomiSanmanKbn = firstDr.ZeikomiSanmanKbn
-            secondeDr.KakuninMarkNaibuID = firstDr.KakuninMarkNaibuID
-            secondeDr.NFusenColorKbn = firstDr.NFusenColorKbn
-            secondeDr.FusenText = firstDr.FusenText
-            secondeDr.NaibuTorihikiKbn = firstDr.NaibuTorihikiKbn
-            secondeDr.DeleteKbn = firstDr.DeleteKbn
+            secondDr.JikkoKbn = firstDr.JikkoKbn
+            secondDr.SearchPatternName = firstDr.SearchPatternName
+            secondDr.KariKamokuNaibuIDFrom = firstDr.KariKamokuNaibuIDFrom
+            secondDr.KariHojoNaibuIDFrom = firstDr.KariHojoNaibuIDFrom
+            secondDr.KariKamokuNaibuIDTo = firstDr.KariKamokuNaibuIDTo
+            secondDr.KariHojoNaibuIDTo = firstDr.KariHojoNaibuIDTo
+            secondDr.KariRonriKbn = firstDr.KariRonriKbn
+            secondDr.KashiKamokuNaibuIDFrom = firstDr.KashiKamokuNaibuIDFrom
+            secondDr.KashiHojoNaibuIDFrom = firstDr.KashiHojoNaibuIDFrom
+            secondDr.KashiKamokuNaibuIDTo = firstDr.KashiKamokuNaibuIDTo
+            secondDr.KashiHojoNaibuIDTo = firstDr.KashiHojoNaibuIDTo
+            secondDr.KessanShiwakeKbn = firstDr.KessanShiwakeKbn
+            secondDr.DenpyoNumberFrom = firstDr.DenpyoNumberFrom
+            secondDr.DenpyoNumberTo = firstDr.DenpyoNumberTo
+            secondDr.NKingakuFrom = firstDr.NKingakuFrom
+            secondDr.NKingakuTo = firstDr.NKingakuTo
+            secondDr.Tekiyo1 = firstDr.Tekiyo1
+            secondDr.Tekiyo2 = firstDr.Tekiyo2
+            secondDr.Tekiyo3 = firstDr.Tekiyo3
+            secondDr.TekiyoRonriKbn = firstDr.TekiyoRonriKbn
+            secondDr.BumonKariKashiKbn = firstDr.BumonKariKashiKbn
+            secondDr.BumonNaibuIDFrom = firstDr.BumonNaibuIDFrom
+            secondDr.BumonNaibuIDTo = firstDr.BumonNaibuIDTo
+            secondDr.InputKariKashiKbn = firstDr.InputKariKashiKbn
+            secondDr.InputMatchKbn = firstDr.InputMatchKbn
+            secondDr.NInputKbn = firstDr.NInputKbn
+            secondDr.ZeiritsuKariKashiKbn = firstDr.ZeiritsuKariKashiKbn
+            secondDr.ZeiritsuMatchKbn = firstDr.ZeiritsuMatchKbn
+            secondDr.ZeiritsuKbn = firstDr.ZeiritsuKbn
+            secondDr.KazeiKariKashiKbn = firstDr.KazeiKariKashiKbn
+            secondDr.KazeiMatchKbn = firstDr.KazeiMatchKbn
+            secondDr.KazeiKbnFrom = firstDr.KazeiKbnFrom
+            secondDr.KazeiKbnTo = firstDr.KazeiKbnTo
+            secondDr.SeikyuKariKashiKbn = firstDr.SeikyuKariKashiKbn
+            secondDr.SeikyuMatchKbn = firstDr.SeikyuMatchKbn
+            secondDr.NSeikyuKbn = firstDr.NSeikyuKbn
+            secondDr.ZeikomiSanmanKbn = firstDr.ZeikomiSanmanKbn
+            secondDr.KakuninMarkNaibuID = firstDr.KakuninMarkNaibuID
+            secondDr.NFusenColorKbn = firstDr.NFusenColorKbn
+            secondDr.FusenText = firstDr.FusenText
+            secondDr.NaibuTorihikiKbn = firstDr.NaibuTorihikiKbn
+            secondDr.DeleteKbn = firstDr.DeleteKbn
             ' SortNumber is swapped along with the content, so the stored sort order follows the
             ' moved pattern.
-            secondeDr.SortNumber = firstDr.SortNumber
+            secondDr.SortNumber = firstDr.SortNumber
 
             firstDr.JimushoID = uDr.JimushoID
             firstDr.NaibuID = uDr.NaibuID
@@ -483,9 +483,9 @@ Partial Public Class frmZaiKcShiwakeErrorCheckShiji
             firstDr.DeleteKbn = uDr.DeleteKbn
             firstDr.SortNumber = uDr.SortNumber
 
-            secondeDr.SerialNumber = secondSerialNumber
+            secondDr.SerialNumber = secondSerialNumber
 
-            Debug.WriteLine("シリアルナンバー入れ替え後[firstDr.SerialNumber:" + firstDr.SerialNumber.ToString + "][secondeDr.SerialNumber:" + secondeDr.SerialNumber.ToString + "] ")
+            Debug.WriteLine("シリアルナンバー入れ替え後[firstDr.SerialNumber:" + firstDr.SerialNumber.ToString + "][secondDr.SerialNumber:" + secondDr.SerialNumber.ToString + "] ")
             Exit Sub
 
         Catch ex As Exception
