@@ -303,11 +303,11 @@ Public Class frmZaiKcShohizeiErrorCheckKikanSettei
                     '内訳表のデータを取得する
                     Dim zaiKeisanOutputResultDataUchiwake As ZaiShKeisanOutputResultData
 
-                    Dim outputKaiinArray As Integer()
-                    outputKaiinArray = New Integer() {}
+                    Dim errorSerialNumberList As Integer()
+                    errorSerialNumberList = New Integer() {}
 
                     ' The months passed are the entered month values, not month counts.
-                    zaiKeisanOutputResultDataUchiwake = New ZaiShKeisanOutputCreateLogicGW().GetKeisanUchiwakeHyoReportDataWithShohizeiErrorSerialNumber(Me.UserContext, cErrorCheckKikanSetteiHolder.Kikbn, cErrorCheckKikanSetteiHolder.FromMonth, cErrorCheckKikanSetteiHolder.ToMonth, outputKaiinArray, "1", cErrorCheckKikanSetteiHolder.ZeigaiPLKamokuOutputKbn)
+                    zaiKeisanOutputResultDataUchiwake = New ZaiShKeisanOutputCreateLogicGW().GetKeisanUchiwakeHyoReportDataWithShohizeiErrorSerialNumber(Me.UserContext, cErrorCheckKikanSetteiHolder.Kikbn, cErrorCheckKikanSetteiHolder.FromMonth, cErrorCheckKikanSetteiHolder.ToMonth, errorSerialNumberList, "1", cErrorCheckKikanSetteiHolder.ZeigaiPLKamokuOutputKbn)
 
                     '内訳表データが取得できるかどうかチェック
                     Dim errorFlg As Boolean = False
