@@ -1037,7 +1037,7 @@ Partial Public Class frmZaiKcShohizeiErrorList
             tsukiSuEnd = tsuki.ConvertTsukiToTsukisu(Me.UserContext, CInt(Me.ShohizeiErrorCheckKikanSetteiHolder.Kikbn), Me.ShohizeiErrorCheckKikanSetteiHolder.ToMonth)
 
             Dim updateTsukiSu As New List(Of Integer)
-            Dim weyTsukisu As Integer
+            Dim wTsukisu As Integer
 
             ' 更新されていないデータを取得
             m_ShiwakeInputBaseDataHolder.GetsujiSelecterUpdate()
@@ -1048,12 +1048,12 @@ Partial Public Class frmZaiKcShohizeiErrorList
                 ' Under KisyoKeisan every month number is shifted by 13 before the lookup and
                 ' the claim, so months 1 to 3 become 14 to 16. Under any other Kikbn they pass
                 ' through unchanged.
-                weyTsukisu = wloopCntTsuki + CInt(If(Me.ShohizeiErrorCheckKikanSetteiHolder.Kikbn = KiKbn.KisyoKeisan, 13, 0))
+                wTsukisu = wloopCntTsuki + CInt(If(Me.ShohizeiErrorCheckKikanSetteiHolder.Kikbn = KiKbn.KisyoKeisan, 13, 0))
 
-                If (m_ShiwakeInputBaseDataHolder.OtherUserUpdateData.UsedOtherUser(weyTsukisu) = False) Then
+                If (m_ShiwakeInputBaseDataHolder.OtherUserUpdateData.UsedOtherUser(wTsukisu) = False) Then
 
                     '他ユーザーが使用していない月数を追加
-                    updateTsukiSu.Add(weyTsukisu)
+                    updateTsukiSu.Add(wTsukisu)
                 End If
             Next
 
