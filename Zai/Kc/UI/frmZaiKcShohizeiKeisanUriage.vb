@@ -868,9 +868,9 @@ Partial Public Class frmZaiKcShohizeiKeisanUriage
         ' table gives a single total row of zeros. Each accumulator follows the column it is added
         ' from below, and the out-of-scope and grand-total columns are never written here.
         Dim goukeiGoukei As Decimal         ' 合計を算出するために使用する
-        Dim goukeiFurikauchiShohizei As Decimal
-        Dim goukeiFurikauchiShohizeiNashi As Decimal
-        Dim goukeiJimushoKaketsukehi As Decimal
+        Dim goukeiZeinukiTorihikiShohizei As Decimal
+        Dim goukeiZeikomiTorihikiKingaku As Decimal
+        Dim goukeiZeikomiTorihikiFurikaeShohizei As Decimal
         Dim goukeiKazeiUriageDaka As Decimal
         Dim goukeiYushutsuUriageDaka As Decimal
         Dim goukeiHiKazeiYushutsu As Decimal
@@ -879,11 +879,11 @@ Partial Public Class frmZaiKcShohizeiKeisanUriage
         ' 合計を算出する開始金額を設定する
         goukeiGoukei = 0
         ' 合計を算出する開始金額を設定する
-        goukeiFurikauchiShohizei = 0
+        goukeiZeinukiTorihikiShohizei = 0
         ' 合計を算出する開始金額を設定する
-        goukeiFurikauchiShohizeiNashi = 0
+        goukeiZeikomiTorihikiKingaku = 0
         ' 合計を算出する開始金額を設定する
-        goukeiJimushoKaketsukehi = 0
+        goukeiZeikomiTorihikiFurikaeShohizei = 0
         ' 合計を算出する開始金額を設定する
         goukeiKazeiUriageDaka = 0
         ' 合計を算出する開始金額を設定する
@@ -896,47 +896,47 @@ Partial Public Class frmZaiKcShohizeiKeisanUriage
         ' 全行データから合計を算出する税率の一覧を取得する
         selectRows = goukeiData.Select(String.Empty, "ZeiritsuKbn DESC")
         ' 明細データを順次書き出す
-        For Each seirowy As DataRow In selectRows
+        For Each dr As DataRow In selectRows
             ' 税率の行ヘッダーを表示します。
-            Me.SetGoukeiNameValue(rowIndex, seirowy.Item("Zeiritsu"), seirowy.Item("IsReducedTax"))
+            Me.SetGoukeiNameValue(rowIndex, dr.Item("Zeiritsu"), dr.Item("IsReducedTax"))
 
             ' Rows arrive sorted by ZeiritsuKbn descending, so display order follows that code,
             ' not the data order. IsReducedTax must not be DBNull here, because CType to Boolean
             ' throws on it.
-            Me.SetGoukeiZeiritsuValue(rowIndex, seirowy.Item("Zeiritsu"), CType(seirowy.Item("IsReducedTax"), Boolean))
+            Me.SetGoukeiZeiritsuValue(rowIndex, dr.Item("Zeiritsu"), CType(dr.Item("IsReducedTax"), Boolean))
 
             ' 税抜取引本体金額
-            Me.SetGoukeiKingakuGoukeiCellValue(KeisanGoukeiColumnIndex.ZeinukiTorihikiKingaku, rowIndex, seirowy.Item("ZeinukiTorihikiKingaku"))
+            Me.SetGoukeiKingakuGoukeiCellValue(KeisanGoukeiColumnIndex.ZeinukiTorihikiKingaku, rowIndex, dr.Item("ZeinukiTorihikiKingaku"))
             ' 合計を加算する
-            goukeiGoukei = goukeiGoukei + NDec(seirowy.Item("ZeinukiTorihikiKingaku"))
+            goukeiGoukei = goukeiGoukei + NDec(dr.Item("ZeinukiTorihikiKingaku"))
             ' 税抜取引消費税
-            Me.SetGoukeiKingakuGoukeiCellValue(KeisanGoukeiColumnIndex.ZeinukiTorihikiShohizei, rowIndex, seirowy.Item("ZeinukiTorihikiShohizei"))
+            Me.SetGoukeiKingakuGoukeiCellValue(KeisanGoukeiColumnIndex.ZeinukiTorihikiShohizei, rowIndex, dr.Item("ZeinukiTorihikiShohizei"))
             ' 合計を加算する
-            goukeiFurikauchiShohizei = goukeiFurikauchiShohizei + NDec(seirowy.Item("ZeinukiTorihikiShohizei"))
+            goukeiZeinukiTorihikiShohizei = goukeiZeinukiTorihikiShohizei + NDec(dr.Item("ZeinukiTorihikiShohizei"))
             ' 税込取引税抜金額
-            Me.SetGoukeiKingakuGoukeiCellValue(KeisanGoukeiColumnIndex.ZeikomiTorihikiKingaku, rowIndex, seirowy.Item("ZeikomiTorihikiKingaku"))
+            Me.SetGoukeiKingakuGoukeiCellValue(KeisanGoukeiColumnIndex.ZeikomiTorihikiKingaku, rowIndex, dr.Item("ZeikomiTorihikiKingaku"))
             ' 合計を加算する
-            goukeiFurikauchiShohizeiNashi = goukeiFurikauchiShohizeiNashi + NDec(seirowy.Item("ZeikomiTorihikiKingaku"))
+            goukeiZeikomiTorihikiKingaku = goukeiZeikomiTorihikiKingaku + NDec(dr.Item("ZeikomiTorihikiKingaku"))
             ' 税込取引振替消費税
-            Me.SetGoukeiKingakuGoukeiCellValue(KeisanGoukeiColumnIndex.ZeikomiTorihikiFurikaeShohizei, rowIndex, seirowy.Item("ZeikomiTorihikiFurikaeShohizei"))
+            Me.SetGoukeiKingakuGoukeiCellValue(KeisanGoukeiColumnIndex.ZeikomiTorihikiFurikaeShohizei, rowIndex, dr.Item("ZeikomiTorihikiFurikaeShohizei"))
             ' 合計を加算する
-            goukeiJimushoKaketsukehi = goukeiJimushoKaketsukehi + NDec(seirowy.Item("ZeikomiTorihikiFurikaeShohizei"))
+            goukeiZeikomiTorihikiFurikaeShohizei = goukeiZeikomiTorihikiFurikaeShohizei + NDec(dr.Item("ZeikomiTorihikiFurikaeShohizei"))
             ' 課税売上高
-            Me.SetGoukeiKingakuGoukeiCellValue(KeisanGoukeiColumnIndex.KazeiUriagedaka, rowIndex, seirowy.Item("KazeiUriagedaka"))
+            Me.SetGoukeiKingakuGoukeiCellValue(KeisanGoukeiColumnIndex.KazeiUriagedaka, rowIndex, dr.Item("KazeiUriagedaka"))
             ' 合計を加算する
-            goukeiKazeiUriageDaka = goukeiKazeiUriageDaka + NDec(seirowy.Item("KazeiUriagedaka"))
+            goukeiKazeiUriageDaka = goukeiKazeiUriageDaka + NDec(dr.Item("KazeiUriagedaka"))
             ' 売上高に係る消費税
-            Me.SetGoukeiKingakuGoukeiCellValue(KeisanGoukeiColumnIndex.Yushutsu, rowIndex, seirowy.Item("Yushutsu"))
+            Me.SetGoukeiKingakuGoukeiCellValue(KeisanGoukeiColumnIndex.Yushutsu, rowIndex, dr.Item("Yushutsu"))
             ' 合計を加算する
-            goukeiYushutsuUriageDaka = goukeiYushutsuUriageDaka + NDec(seirowy.Item("Yushutsu"))
+            goukeiYushutsuUriageDaka = goukeiYushutsuUriageDaka + NDec(dr.Item("Yushutsu"))
             ' 非課税売上高
-            Me.SetGoukeiKingakuGoukeiCellValue(KeisanGoukeiColumnIndex.HiKazeiYushutsu, rowIndex, seirowy.Item("HiKazeiYushutsu"))
+            Me.SetGoukeiKingakuGoukeiCellValue(KeisanGoukeiColumnIndex.HiKazeiYushutsu, rowIndex, dr.Item("HiKazeiYushutsu"))
             ' 合計を加算する
-            goukeiHiKazeiYushutsu = goukeiHiKazeiYushutsu + NDec(seirowy.Item("HiKazeiYushutsu"))
+            goukeiHiKazeiYushutsu = goukeiHiKazeiYushutsu + NDec(dr.Item("HiKazeiYushutsu"))
             ' 非課税売上高に対応する消費税額
-            Me.SetGoukeiKingakuGoukeiCellValue(KeisanGoukeiColumnIndex.Hikazei, rowIndex, seirowy.Item("Hikazei"))
+            Me.SetGoukeiKingakuGoukeiCellValue(KeisanGoukeiColumnIndex.Hikazei, rowIndex, dr.Item("Hikazei"))
             ' 合計を加算する
-            goukeiHikazeiUriageDaka = goukeiHikazeiUriageDaka + NDec(seirowy.Item("Hikazei"))
+            goukeiHikazeiUriageDaka = goukeiHikazeiUriageDaka + NDec(dr.Item("Hikazei"))
             ' 行インデックスをインクリメントする
             rowIndex += 1
         Next
@@ -945,11 +945,11 @@ Partial Public Class frmZaiKcShohizeiKeisanUriage
         ' 税抜取引本体金額
         Me.SetGoukeiKingakuGoukeiCellValue(KeisanGoukeiColumnIndex.ZeinukiTorihikiKingaku, rowIndex, goukeiGoukei)
         ' 税抜取引消費税
-        Me.SetGoukeiKingakuGoukeiCellValue(KeisanGoukeiColumnIndex.ZeinukiTorihikiShohizei, rowIndex, goukeiFurikauchiShohizei)
+        Me.SetGoukeiKingakuGoukeiCellValue(KeisanGoukeiColumnIndex.ZeinukiTorihikiShohizei, rowIndex, goukeiZeinukiTorihikiShohizei)
         ' 税込取引税抜金額
-        Me.SetGoukeiKingakuGoukeiCellValue(KeisanGoukeiColumnIndex.ZeikomiTorihikiKingaku, rowIndex, goukeiFurikauchiShohizeiNashi)
+        Me.SetGoukeiKingakuGoukeiCellValue(KeisanGoukeiColumnIndex.ZeikomiTorihikiKingaku, rowIndex, goukeiZeikomiTorihikiKingaku)
         ' 税込取引振替消費税
-        Me.SetGoukeiKingakuGoukeiCellValue(KeisanGoukeiColumnIndex.ZeikomiTorihikiFurikaeShohizei, rowIndex, goukeiJimushoKaketsukehi)
+        Me.SetGoukeiKingakuGoukeiCellValue(KeisanGoukeiColumnIndex.ZeikomiTorihikiFurikaeShohizei, rowIndex, goukeiZeikomiTorihikiFurikaeShohizei)
         ' 課税売上高
         Me.SetGoukeiKingakuGoukeiCellValue(KeisanGoukeiColumnIndex.KazeiUriagedaka, rowIndex, goukeiKazeiUriageDaka)
         ' 売上高に係る消費税
