@@ -877,11 +877,11 @@ Public Class ZaiKsCSVKessanshoBusinessLogic
         If ret.KessanshoResultData.ZaiBasicInfoData.M_ZaiBasicInfo(0).KamokuTaikeiID = 2 Then
             ' 前期のタイトル行を取得
             For Each swapKamokuCode In IgyoTitleKingakuSwapKamoku
-                Dim beiTitle As CZaiKessanshoZandakaData.C_ZaiKessanshoZandakaRow = ret.KessanshoResultData.TaishakuDs.C_ZaiKessanshoZandaka.FirstOrDefault(Function(x) x.YosoKbn = swapKamokuCode AndAlso x.KingakuOutputKbn = False)
+                Dim titleRow As CZaiKessanshoZandakaData.C_ZaiKessanshoZandakaRow = ret.KessanshoResultData.TaishakuDs.C_ZaiKessanshoZandaka.FirstOrDefault(Function(x) x.YosoKbn = swapKamokuCode AndAlso x.KingakuOutputKbn = False)
                 Dim choukiTitle As CZaiKessanshoZandakaData.C_ZaiKessanshoZandakaRow = ret.KessanshoResultData.TaishakuDs.C_ZaiKessanshoZandaka.FirstOrDefault(Function(x) x.YosoKbn = swapKamokuCode AndAlso x.KingakuOutputKbn)
 
-                If beiTitle IsNot Nothing AndAlso choukiTitle IsNot Nothing Then
-                    beiTitle.KingakuOutputKbn = choukiTitle.KingakuOutputKbn
+                If titleRow IsNot Nothing AndAlso choukiTitle IsNot Nothing Then
+                    titleRow.KingakuOutputKbn = choukiTitle.KingakuOutputKbn
                     choukiTitle.Delete()
                 End If
             Next
