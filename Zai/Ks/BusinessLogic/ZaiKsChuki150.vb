@@ -61,29 +61,29 @@ Public Class ZaiKsChushoKaikeiYoryoOutputCreateLogic
 
         '0.出力条件：顧問先情報取得
         Dim dacKomonsakiInfo As New CmmKomonsakiInfoDac
-        Dim accessioKomonsakiInfo As CmmKomonsakiInfoData = Nothing
+        Dim komonsakiInfoData As CmmKomonsakiInfoData = Nothing
         ' Row 0 of the client and office tables is read below, so each lookup must return at
         ' least one row.
-        accessioKomonsakiInfo = DirectCast(dacKomonsakiInfo.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID), CmmKomonsakiInfoData)
+        komonsakiInfoData = DirectCast(dacKomonsakiInfo.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID), CmmKomonsakiInfoData)
 
         '0.出力条件：事務所情報取得
         Dim dacJimushoInfo As New CmmJimushoInfoDac
-        Dim accessioJimushoInfo As CmmJimushoInfoData = Nothing
+        Dim jimushoInfoData As CmmJimushoInfoData = Nothing
 
-        accessioJimushoInfo = DirectCast(dacJimushoInfo.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID), CmmJimushoInfoData)
+        jimushoInfoData = DirectCast(dacJimushoInfo.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID), CmmJimushoInfoData)
 
         '0.出力条件：共通データアクセス層生成
         Dim kmDac As New Framework.DataAccess.KomonsakiUtilDac()
 
         ' The accountant is looked up by the KanyoZeirishi name of the client's first row.
         Dim ds As DataSet = kmDac.GetZeirishiInfo(userContext.JimushoID,
-                                                       accessioKomonsakiInfo.M_CmmKomonsakiInfo(0).KanyoZeirishi)
+                                                       komonsakiInfoData.M_CmmKomonsakiInfo(0).KanyoZeirishi)
 
         '1.準備：レポート用データクラス生成
         Dim resultData As New ZaiKsChushoKaikeiOutputResultData
 
         '1.1 代表者氏名
-        resultData.DaihyoshaName = accessioKomonsakiInfo.M_CmmKomonsakiInfo(0).DaihyoshaName
+        resultData.DaihyoshaName = komonsakiInfoData.M_CmmKomonsakiInfo(0).DaihyoshaName
 
         '1.2 開始年度／終了年度
         Dim jpEra As New JapaneseEra
@@ -109,9 +109,9 @@ Public Class ZaiKsChushoKaikeiYoryoOutputCreateLogic
         resultData.TeishutsuDay = day
 
         '1.4 税理士・税理士事務所情報
-        resultData.ZeirishiName = accessioKomonsakiInfo.M_CmmKomonsakiInfo(0).KanyoZeirishi
+        resultData.ZeirishiName = komonsakiInfoData.M_CmmKomonsakiInfo(0).KanyoZeirishi
 
-        Dim sJimushoName As String = accessioJimushoInfo.M_CmmJimushoInfo(0).JimushoName
+        Dim sJimushoName As String = jimushoInfoData.M_CmmJimushoInfo(0).JimushoName
         resultData.ZeirishiNumber = ""
         resultData.ZeirishiHojinNumber = ""
         ' Both numbers start as "" and stay that way when no accountant row is found. Only the
@@ -119,7 +119,7 @@ Public Class ZaiKsChushoKaikeiYoryoOutputCreateLogic
         If ds.Tables(0).Rows.Count > 0 Then
             ' The same ZeirishiNumber column goes to the personal or the corporate field,
             ' depending on whether the office is a tax accountant corporation.
-            If accessioJimushoInfo.M_CmmJimushoInfo(0).ZeirishiHoujinKbn = False Then
+            If jimushoInfoData.M_CmmJimushoInfo(0).ZeirishiHoujinKbn = False Then
                 resultData.ZeirishiNumber = NullReplace.NStr(ds.Tables(0).Rows(0).Item("ZeirishiNumber"))
             Else
                 resultData.ZeirishiHojinNumber = NullReplace.NStr(ds.Tables(0).Rows(0).Item("ZeirishiNumber"))
@@ -129,24 +129,24 @@ Public Class ZaiKsChushoKaikeiYoryoOutputCreateLogic
         ' blank line appears. For example, an empty name with Address1 "A" and Address2 "B"
         ' gives "A" & CrLf & "B".
         If sJimushoName.Length > 0 Then
-            If accessioJimushoInfo.M_CmmJimushoInfo(0).Address1.Length > 0 Then
-                sJimushoName = sJimushoName + ControlChars.CrLf + accessioJimushoInfo.M_CmmJimushoInfo(0).Address1
+            If jimushoInfoData.M_CmmJimushoInfo(0).Address1.Length > 0 Then
+                sJimushoName = sJimushoName + ControlChars.CrLf + jimushoInfoData.M_CmmJimushoInfo(0).Address1
             End If
         Else
-            sJimushoName = accessioJimushoInfo.M_CmmJimushoInfo(0).Address1
+            sJimushoName = jimushoInfoData.M_CmmJimushoInfo(0).Address1
         End If
         If sJimushoName.Length > 0 Then
-            If accessioJimushoInfo.M_CmmJimushoInfo(0).Address2.Length > 0 Then
-                sJimushoName = sJimushoName + ControlChars.CrLf + accessioJimushoInfo.M_CmmJimushoInfo(0).Address2
+            If jimushoInfoData.M_CmmJimushoInfo(0).Address2.Length > 0 Then
+                sJimushoName = sJimushoName + ControlChars.CrLf + jimushoInfoData.M_CmmJimushoInfo(0).Address2
             End If
 
         Else
-            sJimushoName = accessioJimushoInfo.M_CmmJimushoInfo(0).Address2
+            sJimushoName = jimushoInfoData.M_CmmJimushoInfo(0).Address2
         End If
         resultData.JimushoName = sJimushoName
 
         '1.5 税理士連絡先
-        Dim Teldata As String = accessioKomonsakiInfo.M_CmmKomonsakiInfo(0).KanyoZeirishiTel        '連絡先
+        Dim Teldata As String = komonsakiInfoData.M_CmmKomonsakiInfo(0).KanyoZeirishiTel        '連絡先
         ' Split always returns at least one element, so TelArray(0) exists even for an empty
         ' string. For example, "03-1234-5678" fills Tel1 to Tel3, and "0312345678" fills only
         ' Tel1. Tel2 and Tel3 stay unset when parts are missing, and any part after the third
@@ -161,7 +161,7 @@ Public Class ZaiKsChushoKaikeiYoryoOutputCreateLogic
         End If
 
         '1.7 所属税理士会
-        resultData.ShozokuZeirishikai = accessioJimushoInfo.M_CmmJimushoInfo(0).ShozokuZeirishikai
+        resultData.ShozokuZeirishikai = jimushoInfoData.M_CmmJimushoInfo(0).ShozokuZeirishikai
         '1.8 出力区分
         resultData.CheckListOutkbn = checkListOutKbn
         resultData.DouishoOutkbn = douishoOutKbn
