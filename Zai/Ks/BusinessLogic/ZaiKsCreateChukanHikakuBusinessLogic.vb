@@ -414,21 +414,21 @@ hozon:
         Next
 
         ''Set 自己資本比率を計算用として算出・格納する
-        Dim curJishikanshu As String = ""
-        Dim prvJishikanshu As String = ""
+        Dim shisanYosoKbn As String = ""
+        Dim uriageYosoKbn As String = ""
         ' Composition denominators are read from the merged output before the sign flip and
         ' the thousands conversion below. That keeps them in the same unit as the amounts they
         ' divide. Each is negated here when its row is Minus, matching the flip the loop
         ' applies to every row.
-        curJishikanshu = YosoKanri.GetYosoKbn(ZaiKsYosoShikibetsuBusinessLogic.YosoShikibetsuId.Shisan.ToString, "1")
+        shisanYosoKbn = YosoKanri.GetYosoKbn(ZaiKsYosoShikibetsuBusinessLogic.YosoShikibetsuId.Shisan.ToString, "1")
 
         ' GyoshuKbn "2" uses JunUriageKei as the denominator for P rows, and any other value
         ' uses JunUriage.
         If zaiKessanshoResultData.ZaiBasicInfoData.M_ZaiBasicInfo(0).GyoshuKbn.Equals("2") = True Then
-            prvJishikanshu = YosoKanri.GetYosoKbn(ZaiKsYosoShikibetsuBusinessLogic.YosoShikibetsuId.JunUriageKei.ToString, "1")
+            uriageYosoKbn = YosoKanri.GetYosoKbn(ZaiKsYosoShikibetsuBusinessLogic.YosoShikibetsuId.JunUriageKei.ToString, "1")
 
         Else
-            prvJishikanshu = YosoKanri.GetYosoKbn(ZaiKsYosoShikibetsuBusinessLogic.YosoShikibetsuId.JunUriage.ToString, "1")
+            uriageYosoKbn = YosoKanri.GetYosoKbn(ZaiKsYosoShikibetsuBusinessLogic.YosoShikibetsuId.JunUriage.ToString, "1")
         End If
 
         Dim sagakuYososhikibetsuId As String
@@ -442,33 +442,33 @@ hozon:
 
         Dim sagaku As Decimal = 0
         Dim zenkisagaku As Decimal = 0
-        Dim curJishikanshuRows() As CZaiKessanshoZandakaData.C_ZaiKessanshoZandakaRow
-        curJishikanshuRows = DirectCast(zaiKessanshoHikakuData.C_ZaiKessanshoZandaka.Select(String.Format("InyoKamokuKbn = {0} AND YosoKbn = {1}", CStr(1), curJishikanshu)), CZaiKessanshoZandakaData.C_ZaiKessanshoZandakaRow())
-        If curJishikanshuRows.Length <> 0 Then
+        Dim shisanRows() As CZaiKessanshoZandakaData.C_ZaiKessanshoZandakaRow
+        shisanRows = DirectCast(zaiKessanshoHikakuData.C_ZaiKessanshoZandaka.Select(String.Format("InyoKamokuKbn = {0} AND YosoKbn = {1}", CStr(1), shisanYosoKbn)), CZaiKessanshoZandakaData.C_ZaiKessanshoZandakaRow())
+        If shisanRows.Length <> 0 Then
             ' Only the first matching row counts. With no match the denominator is 0, and
             ' CalcKoseihi then returns "    0".
-            curhizogenka = curJishikanshuRows(0).TokiZandaka * If(curJishikanshuRows(0).SeifuKbn = ZaiKsConst.SeiFuKbn.M.ToString, -1, 1)
-            zenkihizogenka = curJishikanshuRows(0).ZenkiZandaka * If(curJishikanshuRows(0).SeifuKbn = ZaiKsConst.SeiFuKbn.M.ToString, -1, 1)
+            curhizogenka = shisanRows(0).TokiZandaka * If(shisanRows(0).SeifuKbn = ZaiKsConst.SeiFuKbn.M.ToString, -1, 1)
+            zenkihizogenka = shisanRows(0).ZenkiZandaka * If(shisanRows(0).SeifuKbn = ZaiKsConst.SeiFuKbn.M.ToString, -1, 1)
         Else
             curhizogenka = 0
             zenkihizogenka = 0
         End If
 
-        Dim prvJishikanshuRows() As CZaiKessanshoZandakaData.C_ZaiKessanshoZandakaRow
-        prvJishikanshuRows = DirectCast(zaiKessanshoHikakuData.C_ZaiKessanshoZandaka.Select(String.Format("InyoKamokuKbn = {0} AND YosoKbn = {1}", CStr(1), prvJishikanshu)), CZaiKessanshoZandakaData.C_ZaiKessanshoZandakaRow())
-        If prvJishikanshuRows.Length <> 0 Then
-            prvsyueki = prvJishikanshuRows(0).TokiZandaka * If(prvJishikanshuRows(0).SeifuKbn = ZaiKsConst.SeiFuKbn.M.ToString, -1, 1)
-            zenkisyueki = prvJishikanshuRows(0).ZenkiZandaka * If(prvJishikanshuRows(0).SeifuKbn = ZaiKsConst.SeiFuKbn.M.ToString, -1, 1)
+        Dim uriageRows() As CZaiKessanshoZandakaData.C_ZaiKessanshoZandakaRow
+        uriageRows = DirectCast(zaiKessanshoHikakuData.C_ZaiKessanshoZandaka.Select(String.Format("InyoKamokuKbn = {0} AND YosoKbn = {1}", CStr(1), uriageYosoKbn)), CZaiKessanshoZandakaData.C_ZaiKessanshoZandakaRow())
+        If uriageRows.Length <> 0 Then
+            prvsyueki = uriageRows(0).TokiZandaka * If(uriageRows(0).SeifuKbn = ZaiKsConst.SeiFuKbn.M.ToString, -1, 1)
+            zenkisyueki = uriageRows(0).ZenkiZandaka * If(uriageRows(0).SeifuKbn = ZaiKsConst.SeiFuKbn.M.ToString, -1, 1)
         Else
             prvsyueki = 0
             zenkisyueki = 0
         End If
 
-        Dim sagakuJishikanshuRows() As CZaiKessanshoZandakaData.C_ZaiKessanshoZandakaRow
-        sagakuJishikanshuRows = DirectCast(zaiKessanshoHikakuData.C_ZaiKessanshoZandaka.Select(String.Format("InyoKamokuKbn = {0} AND YosoKbn = {1}", CStr(1), sagakuYososhikibetsuId)), CZaiKessanshoZandakaData.C_ZaiKessanshoZandakaRow())
-        If sagakuJishikanshuRows.Length <> 0 Then
-            sagaku = sagakuJishikanshuRows(0).TokiZandaka * If(sagakuJishikanshuRows(0).SeifuKbn = ZaiKsConst.SeiFuKbn.M.ToString, -1, 1)
-            zenkisagaku = sagakuJishikanshuRows(0).ZenkiZandaka * If(sagakuJishikanshuRows(0).SeifuKbn = ZaiKsConst.SeiFuKbn.M.ToString, -1, 1)
+        Dim sagakuRows() As CZaiKessanshoZandakaData.C_ZaiKessanshoZandakaRow
+        sagakuRows = DirectCast(zaiKessanshoHikakuData.C_ZaiKessanshoZandaka.Select(String.Format("InyoKamokuKbn = {0} AND YosoKbn = {1}", CStr(1), sagakuYososhikibetsuId)), CZaiKessanshoZandakaData.C_ZaiKessanshoZandakaRow())
+        If sagakuRows.Length <> 0 Then
+            sagaku = sagakuRows(0).TokiZandaka * If(sagakuRows(0).SeifuKbn = ZaiKsConst.SeiFuKbn.M.ToString, -1, 1)
+            zenkisagaku = sagakuRows(0).ZenkiZandaka * If(sagakuRows(0).SeifuKbn = ZaiKsConst.SeiFuKbn.M.ToString, -1, 1)
         Else
             sagaku = 0
             zenkisagaku = 0
