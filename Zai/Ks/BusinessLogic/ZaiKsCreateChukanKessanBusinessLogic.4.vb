@@ -610,32 +610,32 @@ Partial Public Class ZaiKsCreateChukanKessanBusinessLogic
         Dim sonnekichoseiDrs() As CZaiKessanshoZandakaData.C_ZaiKessanshoZandakaRow = zaiKessanshoZandakaData.C_ZaiKessanshoZandaka.Select(sonnekichoseiSakujoJoken.ToString()) '消去対象行
         If sonnekichoseiDrs.Length >= 1 Then
             '範囲内の残高がすべて0なら削除
-            Dim yosoKbnKaiji As String = YosoKanri.GetYosoKbn(ZaiKsYosoShikibetsuBusinessLogic.YosoShikibetsuId.RangeSonnekiChosei.ToString(), "0")
-            Dim jyokenHoitsu As New System.Text.StringBuilder("YosoKbn Like '")
-            jyokenHoitsu.Append(yosoKbnKaiji)
-            jyokenHoitsu.Append("*'")
+            Dim rangeSonnekichoseiYosoKbn As String = YosoKanri.GetYosoKbn(ZaiKsYosoShikibetsuBusinessLogic.YosoShikibetsuId.RangeSonnekiChosei.ToString(), "0")
+            Dim rangeJoken As New System.Text.StringBuilder("YosoKbn Like '")
+            rangeJoken.Append(rangeSonnekichoseiYosoKbn)
+            rangeJoken.Append("*'")
             ' Compute returns DBNull when no row matches the range, so for an empty range the
             ' result depends on what NDec returns for DBNull.
-            Dim Max As Decimal = Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec((zaiKessanshoZandakaData.C_ZaiKessanshoZandaka.Compute("MAX(Zandaka)", jyokenHoitsu.ToString())))
-            Dim Min As Decimal = Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec((zaiKessanshoZandakaData.C_ZaiKessanshoZandaka.Compute("MIN(Zandaka)", jyokenHoitsu.ToString())))
+            Dim Max As Decimal = Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec((zaiKessanshoZandakaData.C_ZaiKessanshoZandaka.Compute("MAX(Zandaka)", rangeJoken.ToString())))
+            Dim Min As Decimal = Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec((zaiKessanshoZandakaData.C_ZaiKessanshoZandaka.Compute("MIN(Zandaka)", rangeJoken.ToString())))
             ' A maximum and minimum both of zero means every balance in the range is zero, so
             ' the adjustment line is dropped.
             If Max = 0 AndAlso Min = 0 Then
                 sonnekichoseiDrs(0).Delete()
             Else '異なる値を持っていたら
                 '基準となる売上総損益の行を見つける
-                Dim yosoKbnKijunKaiji As String = YosoKanri.GetYosoKbn(ZaiKsYosoShikibetsuBusinessLogic.YosoShikibetsuId.UriageSoSoneki.ToString(), "1")
+                Dim uriageSoSonekiYosoKbn As String = YosoKanri.GetYosoKbn(ZaiKsYosoShikibetsuBusinessLogic.YosoShikibetsuId.UriageSoSoneki.ToString(), "1")
                 Dim jyoken As New System.Text.StringBuilder("YosoKbn = '")
-                jyoken.Append(yosoKbnKijunKaiji)
+                jyoken.Append(uriageSoSonekiYosoKbn)
                 jyoken.Append("'")
 
                 '基準行 - 損益調整行 の値を、損益調整行に代入
-                Dim basseSonekiKijunRows As CZaiKessanshoZandakaData.C_ZaiKessanshoZandakaRow() = zaiKessanshoZandakaData.C_ZaiKessanshoZandaka.Select(jyoken.ToString())
-                If basseSonekiKijunRows.Length > 0 Then
+                Dim uriageSoSonekiRows As CZaiKessanshoZandakaData.C_ZaiKessanshoZandakaRow() = zaiKessanshoZandakaData.C_ZaiKessanshoZandaka.Select(jyoken.ToString())
+                If uriageSoSonekiRows.Length > 0 Then
                     ' The adjustment becomes gross profit minus its current value, e.g. gross
                     ' profit 1,000 and adjustment 1,200 give -200. It is left unchanged when
                     ' no gross-profit row exists. Only the first row of each is used.
-                    sonnekichoseiDrs(0).Zandaka = basseSonekiKijunRows(0).Zandaka - sonnekichoseiDrs(0).Zandaka
+                    sonnekichoseiDrs(0).Zandaka = uriageSoSonekiRows(0).Zandaka - sonnekichoseiDrs(0).Zandaka
                 End If
             End If
         End If
