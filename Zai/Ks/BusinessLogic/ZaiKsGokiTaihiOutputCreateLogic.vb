@@ -185,9 +185,9 @@ Public Class ZaiKsGokiTaihiOutputCreateLogic
         End If
 
         ' 帳票オーダーデータ
-        Dim dozokuiChohyoKamokuAllRecords As VZaiChohyoOrderExData
-        Dim dozokuiChohyoKamokuTaiyoRecords As VZaiChohyoOrderExData
-        Dim dozokuiChohyoKamokuRecord As VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow
+        Dim chohyoKamokuAllRecords As VZaiChohyoOrderExData
+        Dim chohyoKamokuTaishoRecords As VZaiChohyoOrderExData
+        Dim chohyoKamokuRecord As VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow
 
         ' 科目残高データセット
         Dim kamokuZandakaData() As CZaiKamokuZandakaData
@@ -222,7 +222,7 @@ Public Class ZaiKsGokiTaihiOutputCreateLogic
         Dim vChohyoOrderExDac As New ZaiKsVChohyoOrderExDac
         ' Only order rows for report number 1 are loaded. They are split into printable rows
         ' below, but the full set is still used for the denominator sign.
-        dozokuiChohyoKamokuAllRecords = CType(vChohyoOrderExDac.SelectInfoKsVChohyoOrderEx( _
+        chohyoKamokuAllRecords = CType(vChohyoOrderExDac.SelectInfoKsVChohyoOrderEx( _
                                         userContext.JimushoID _
                                         , userContext.Komonsaki.NaibuID _
                                         , ChohyoNumber _
@@ -324,7 +324,7 @@ Public Class ZaiKsGokiTaihiOutputCreateLogic
         ' 期ごとの値
         Dim nendoDate(4) As Date
         Dim ninzu(4) As Decimal
-        Dim tochiKihonzaisanNinzu(4) As Decimal
+        Dim seizoNinzu(4) As Decimal
         Dim tsukiStr As New StringBuilder          ' 処理対象月取得
         Dim nendoStr As New StringBuilder          ' 年度取得
         Dim zenshaNinzuStr As New StringBuilder    ' 人数取得
@@ -334,10 +334,10 @@ Public Class ZaiKsGokiTaihiOutputCreateLogic
         Dim koseihiChohyoOrderRows() As VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow
 
         ' 出力対象の帳票オーダーを抽出する
-        dozokuiChohyoKamokuTaiyoRecords = New VZaiChohyoOrderExData
+        chohyoKamokuTaishoRecords = New VZaiChohyoOrderExData
         ' The empty set created on the line above is filled by SelectAndSortChohyoOrder and
         ' returned. Only these filtered and sorted rows are printed.
-        dozokuiChohyoKamokuTaiyoRecords = SelectAndSortChohyoOrder(dozokuiChohyoKamokuAllRecords, gokiTaihiInputData.OutputKbn, dozokuiChohyoKamokuTaiyoRecords)
+        chohyoKamokuTaishoRecords = SelectAndSortChohyoOrder(chohyoKamokuAllRecords, gokiTaihiInputData.OutputKbn, chohyoKamokuTaishoRecords)
 
         Dim tsukisuFrom As Integer                 ' 処理対象月数
 
@@ -426,14 +426,14 @@ Public Class ZaiKsGokiTaihiOutputCreateLogic
                 zenNendoJigyoshoSuRecords = Nothing
                 zenNendoJigyoshoSuRecords = CType(zenshaNinzuData.M_ZaiZenshaNinzu.Select(zenshaNinzuStr.ToString), ZaiZenshaNinzuData.M_ZaiZenshaNinzuRow())
 
-                tochiKihonzaisanNinzu(nendoNo - 1) = GetNendobetuNinzu(zenNendoJigyoshoSuRecords, tsukisuFrom, nendoNo, outputStyleZennnenOutput)
+                seizoNinzu(nendoNo - 1) = GetNendobetuNinzu(zenNendoJigyoshoSuRecords, tsukisuFrom, nendoNo, outputStyleZennnenOutput)
 
                 ' 構成比の分母を取得する
                 koseihiGokeiKamokuRows = CType(gokeiKamokuZandakaData(nendoNo - 1).C_ZaiGokeiKamokuZandaka.Select(gokeiKamokuTaishoStr.ToString), CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow())
                 ' The denominator's sign comes from an order row quoting the total's id. The
                 ' search covers all order rows, not only the printable ones. With no such row,
                 ' the denominator stays positive.
-                koseihiChohyoOrderRows = CType(dozokuiChohyoKamokuAllRecords.V_ZaiChohyoOrderEx.Select(gokeiKamokuTaishoStrSyakuyo.ToString), VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow())
+                koseihiChohyoOrderRows = CType(chohyoKamokuAllRecords.V_ZaiChohyoOrderEx.Select(gokeiKamokuTaishoStrSyakuyo.ToString), VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow())
                 If koseihiChohyoOrderRows.Length > 0 Then
                     koseihiBunboSeihuKbn = koseihiChohyoOrderRows(0).SeifuKbn
                 Else
@@ -456,7 +456,7 @@ Public Class ZaiKsGokiTaihiOutputCreateLogic
                                     , tsukiNo _
                                     , gokiTaihiInputData.KingakuTanni _
                                     , ninzu _
-                                    , tochiKihonzaisanNinzu _
+                                    , seizoNinzu _
                                     , outputStyleZennnenOutput _
                                     , shoriTsukiKikanTo _
                                     , nendoDate _
@@ -471,34 +471,34 @@ Public Class ZaiKsGokiTaihiOutputCreateLogic
             Dim sonzaiFlg As String = ""
 
             ' 帳票オーダー件数分ループ
-            For koumokuNo As Integer = 0 To dozokuiChohyoKamokuTaiyoRecords.V_ZaiChohyoOrderEx.Count - 1
+            For koumokuNo As Integer = 0 To chohyoKamokuTaishoRecords.V_ZaiChohyoOrderEx.Count - 1
 
                 ' 印字しない行
                 Dim kaipageFlg As Boolean = False
 
-                dozokuiChohyoKamokuRecord = dozokuiChohyoKamokuTaiyoRecords.V_ZaiChohyoOrderEx(koumokuNo)
+                chohyoKamokuRecord = chohyoKamokuTaishoRecords.V_ZaiChohyoOrderEx(koumokuNo)
 
                 ' SelectAndSortChohyoOrder keeps only GyoKbn 0 and 2, so one of these two
                 ' branches always fills the period rows before MakeMeisaiData runs.
-                If dozokuiChohyoKamokuRecord.GyoKbn.Equals(GyoKbnKamoku) Then
+                If chohyoKamokuRecord.GyoKbn.Equals(GyoKbnKamoku) Then
 
                     ' 科目行
 
                     ' 帳票オーダーに対応する科目の条件
                     currentKamokuDacWhere = New StringBuilder
                     currentKamokuDacWhere.Append("KamokuNaibuID =  ")
-                    currentKamokuDacWhere.Append(dozokuiChohyoKamokuRecord.InyoKamokuNaibuID.ToString)
+                    currentKamokuDacWhere.Append(chohyoKamokuRecord.InyoKamokuNaibuID.ToString)
 
                     currentZandakaDacWhere = New StringBuilder
                     currentZandakaDacWhere.Append("GyoRenban =  ")
-                    currentZandakaDacWhere.Append(dozokuiChohyoKamokuRecord.GyoRenban.ToString)
+                    currentZandakaDacWhere.Append(chohyoKamokuRecord.GyoRenban.ToString)
                     currentZandakaDacWhere.Append(" AND HyoKbn = ")
-                    currentZandakaDacWhere.Append(dozokuiChohyoKamokuRecord.HyoKbn.ToString)
+                    currentZandakaDacWhere.Append(chohyoKamokuRecord.HyoKbn.ToString)
 
                     ' All printable order rows at this position (same GyoRenban and HyoKbn)
                     ' form one printed line. A single row prints as is; several rows are
                     ' summed.
-                    selectedKamokuRows = CType(dozokuiChohyoKamokuTaiyoRecords.V_ZaiChohyoOrderEx.Select(currentZandakaDacWhere.ToString & sonzaiFlg), VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow())
+                    selectedKamokuRows = CType(chohyoKamokuTaishoRecords.V_ZaiChohyoOrderEx.Select(currentZandakaDacWhere.ToString & sonzaiFlg), VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow())
 
                     If selectedKamokuRows.Length = 1 Then
 
@@ -516,7 +516,7 @@ Public Class ZaiKsGokiTaihiOutputCreateLogic
                             ' keeps its stored amounts for later months.
                             currentKamokuDataRows(nendoNo) = kamokuZandakaData(nendoNo).C_ZaiKamokuZandaka.NewC_ZaiKamokuZandakaRow
                             currentKamokuDataRows(nendoNo).ItemArray = kamokuZandakaRows(0).ItemArray
-                            SetKamokuSeifuKbn(currentKamokuDataRows(nendoNo), dozokuiChohyoKamokuTaiyoRecords, tsukiNo)
+                            SetKamokuSeifuKbn(currentKamokuDataRows(nendoNo), chohyoKamokuTaishoRecords, tsukiNo)
                         Next
                     ElseIf 1 < selectedKamokuRows.Length Then
 
@@ -538,7 +538,7 @@ Public Class ZaiKsGokiTaihiOutputCreateLogic
                             kamokuZandakaRows = CType(kamokuZandakaData(nendoNo).C_ZaiKamokuZandaka.Select(taishoKamokuStr.ToString), CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow())
                             ' kiKbn is nendoNo + 1, so the current period is 1, matching the
                             ' check in GetKingaku.
-                            kamokuZandakaRows = SumKamokuDataRow(kamokuZandakaRows, outputStyleZennnenOutput, tsukiNo, gokiTaihiInputData.KessanShiwakeKbn, gokiTaihiInputData.OutputKbn, nendoNo + 1, dozokuiChohyoKamokuTaiyoRecords)
+                            kamokuZandakaRows = SumKamokuDataRow(kamokuZandakaRows, outputStyleZennnenOutput, tsukiNo, gokiTaihiInputData.KessanShiwakeKbn, gokiTaihiInputData.OutputKbn, nendoNo + 1, chohyoKamokuTaishoRecords)
 
                             ' 集計した値を対象科目のデータとして扱う
                             If 0 < kamokuZandakaRows.Length Then
@@ -571,12 +571,12 @@ Public Class ZaiKsGokiTaihiOutputCreateLogic
 
                     End If
 
-                ElseIf dozokuiChohyoKamokuRecord.GyoKbn.Equals(GyoKbnGokei) Then
+                ElseIf chohyoKamokuRecord.GyoKbn.Equals(GyoKbnGokei) Then
 
                     ' 合計行
                     currentKamokuDacWhere = New StringBuilder
                     currentKamokuDacWhere.Append("GokeiNaibuID =  ")
-                    currentKamokuDacWhere.Append(dozokuiChohyoKamokuRecord.InyoKamokuNaibuID.ToString)
+                    currentKamokuDacWhere.Append(chohyoKamokuRecord.InyoKamokuNaibuID.ToString)
 
                     For nendoNo As Integer = 0 To 4
                         ' 各期ごとに合計科目残高を取得する
@@ -598,7 +598,7 @@ Public Class ZaiKsGokiTaihiOutputCreateLogic
                     gokiTaihiMeisaiRow = gokiTaihiMeisaiData.C_ZaiGokiTaihiMeisai.NewC_ZaiGokiTaihiMeisaiRow
 
                     gokiTaihiMeisaiRow = MakeMeisaiData(gokiTaihiMeisaiRow, gokiTaihiInputData.OutputKbn, tsukisuFrom, tsukiNo, koseihiBunbo, outputStyleSuseiKijunNen _
-                            , outputStyleZennnenOutput, gokiTaihiInputData.KessanShiwakeKbn, dozokuiChohyoKamokuRecord, currentKamokuDataRows, currentGokeiKamokuDataRows)
+                            , outputStyleZennnenOutput, gokiTaihiInputData.KessanShiwakeKbn, chohyoKamokuRecord, currentKamokuDataRows, currentGokeiKamokuDataRows)
 
                     ' This zero test runs on yen amounts before any conversion to thousands. A
                     ' line whose amounts are all under 1,000 yen is therefore kept and then
