@@ -55,10 +55,10 @@ Public Class ZaiKsTaishakuSonekiSuiihyoOutputCreateLogic
         '共通部　基本情報モデル
         resuts.zaiBasicInfoData = (New ZaiBasicInfoDac).SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID, Nothing, Nothing, 0)
         '勘定科目
-        Dim gaikeiKanzi As ZaiKanjoKamokuData = (New ZaiKanjoKamokuDac).SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID, Nothing, Nothing, 0)
+        Dim kamokuData As ZaiKanjoKamokuData = (New ZaiKanjoKamokuDac).SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID, Nothing, Nothing, 0)
 
         '要素識別
-        Dim ysKanzi As ZaiYosoShikibetsuData = (New ZaiYosoShikibetsuDac).SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID, Nothing, Nothing, 0)
+        Dim yosoShikibetsuData As ZaiYosoShikibetsuData = (New ZaiYosoShikibetsuDac).SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID, Nothing, Nothing, 0)
 
         Dim zandakaDataLogic As ZaiFw2ZandakaLogic = New ZaiFw2ZandakaLogic
         ' Slots 1 to 5 hold periods 1 (current) to 5, numbered as in KiKbnGoki. Slots 0 and 6
@@ -80,10 +80,10 @@ Public Class ZaiKsTaishakuSonekiSuiihyoOutputCreateLogic
         Dim jogaiKamokuArr As ArrayList = New ArrayList()
         ' Collects the accounts of the RangeUriageGenkaShiireIgai element. These are left out
         ' of the detail ranking in both monthly passes.
-        For Each targetRow As ZaiYosoShikibetsuData.M_ZaiYosoShikibetsuRow In ysKanzi.M_ZaiYosoShikibetsu.Select(String.Format("KamokuKbn=0 and YosoShikibetsuID='{0}'", "RangeUriageGenkaShiireIgai"))
+        For Each targetRow As ZaiYosoShikibetsuData.M_ZaiYosoShikibetsuRow In yosoShikibetsuData.M_ZaiYosoShikibetsu.Select(String.Format("KamokuKbn=0 and YosoShikibetsuID='{0}'", "RangeUriageGenkaShiireIgai"))
             ' Matches on YosoKbn equality, not on a prefix as the detail filters do.
-            For Each toujougengakuRow As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow In gaikeiKanzi.M_ZaiKanjoKamoku.Select(String.Format("YosoKbn='{0}'", targetRow.YosoKbn))
-                jogaiKamokuArr.Add(toujougengakuRow.KamokuNaibuID.ToString())
+            For Each kamokuRow As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow In kamokuData.M_ZaiKanjoKamoku.Select(String.Format("YosoKbn='{0}'", targetRow.YosoKbn))
+                jogaiKamokuArr.Add(kamokuRow.KamokuNaibuID.ToString())
             Next
         Next
         Dim jogaiKamoku As String = String.Join(",", CType(jogaiKamokuArr.ToArray(GetType(String)), String()))
@@ -118,16 +118,16 @@ Public Class ZaiKsTaishakuSonekiSuiihyoOutputCreateLogic
         settingSonekiDataList = GetSonekiRowData(resuts.zaiBasicInfoData)
         ' The balance-sheet pass receives no budgets; only the P&L pass below builds the
         ' budget table.
-        resuts = MakeTaishakuSonekiData(True, resuts, settingDataList, zandakaData, gokeiZandakaData, Nothing, Nothing, ysKanzi, zandakaConst, kessanKbnStr, jogaiKamoku)
-        resuts = MakeTaishakuSonekiData(False, resuts, settingSonekiDataList, zandakaData, gokeiZandakaData, tougetsuYosanData, tougetsuGokeiKamokuYosanData, ysKanzi, zandakaConst, kessanKbnStr, jogaiKamoku)
-        resuts = MakeAverageData(True, resuts, zandakaData, gokeiZandakaData, gaikeiKanzi, Nothing, Nothing, ysKanzi, kessanKbnStr)
-        resuts = MakeAverageData(False, resuts, zandakaData, gokeiZandakaData, gaikeiKanzi, tougetsuYosanData, tougetsuGokeiKamokuYosanData, ysKanzi, kessanKbnStr)
+        resuts = MakeTaishakuSonekiData(True, resuts, settingDataList, zandakaData, gokeiZandakaData, Nothing, Nothing, yosoShikibetsuData, zandakaConst, kessanKbnStr, jogaiKamoku)
+        resuts = MakeTaishakuSonekiData(False, resuts, settingSonekiDataList, zandakaData, gokeiZandakaData, tougetsuYosanData, tougetsuGokeiKamokuYosanData, yosoShikibetsuData, zandakaConst, kessanKbnStr, jogaiKamoku)
+        resuts = MakeAverageData(True, resuts, zandakaData, gokeiZandakaData, kamokuData, Nothing, Nothing, yosoShikibetsuData, kessanKbnStr)
+        resuts = MakeAverageData(False, resuts, zandakaData, gokeiZandakaData, kamokuData, tougetsuYosanData, tougetsuGokeiKamokuYosanData, yosoShikibetsuData, kessanKbnStr)
         resuts.OutputDataFlg = True
         '　後処理
-        ysKanzi.Dispose()
-        ysKanzi = Nothing
-        gaikeiKanzi.Dispose()
-        gaikeiKanzi = Nothing
+        yosoShikibetsuData.Dispose()
+        yosoShikibetsuData = Nothing
+        kamokuData.Dispose()
+        kamokuData = Nothing
         Return resuts
     End Function
 #End Region
