@@ -37,15 +37,15 @@ Public Class ZaiKsTsukisuCalcLogic
         Dim _TsukiInfo As CZaiTsukisuData = GetTsukiInfo(userContext, kikbn)
 
         ''事業年度の該当月数を調べる
-        For Each _shunoRow As CZaiTsukisuData.C_ZaiTsukisuRow In _TsukiInfo.C_ZaiTsukisu
+        For Each _tsukisuRow As CZaiTsukisuData.C_ZaiTsukisuRow In _TsukiInfo.C_ZaiTsukisu
             ' Both bounds are inclusive. If periods overlap, the first row in table order
             ' wins.
-            If _shunoRow.KikanFrom <= checkdate AndAlso checkdate <= _shunoRow.KikanTo Then
+            If _tsukisuRow.KikanFrom <= checkdate AndAlso checkdate <= _tsukisuRow.KikanTo Then
                 ' The row's Tsukisu value is returned, not its position in the table.
-                tsukisu = _shunoRow.Tsukisu
+                tsukisu = _tsukisuRow.Tsukisu
                 Exit For
             End If
-        Next _shunoRow
+        Next _tsukisuRow
         ' Only the Integer is kept, so the data set can be disposed before returning.
         _TsukiInfo.Dispose()
         Return tsukisu
