@@ -15,10 +15,10 @@ Public Class ZaiKsYakuinBusinessLogic
 
     Public Function GetData(ByVal UserContext As UserContextData) As DataSet
         Dim ds As New DataSet
-        Dim zkzdi As New ZaiKbnNameInfoDac
+        Dim dacKbnNameInfo As New ZaiKbnNameInfoDac
         ' No null or empty check is made here; callers must handle whatever SelectInfo
         ' returns.
-        ds = zkzdi.SelectInfo(UserContext.JimushoID, UserContext.Komonsaki.NaibuID, Nothing, Nothing, 0)
+        ds = dacKbnNameInfo.SelectInfo(UserContext.JimushoID, UserContext.Komonsaki.NaibuID, Nothing, Nothing, 0)
         Return ds
     End Function
 
