@@ -145,7 +145,7 @@ Public Class ZaiKsCSVKessanshoOutputEdit
 
 
                         'M_科目領域の合計科目か判断する.
-                        Dim killUnderline = totalCategoryCodeList.Contains(line(4))
+                        Dim isGokeiKamoku = totalCategoryCodeList.Contains(line(4))
 
                         ' The indent is (level - 2) * 2 spaces with a floor of 0, so level 4
                         ' gives 4 spaces and levels 1 to 2 give none. A non-numeric level
@@ -161,7 +161,7 @@ Public Class ZaiKsCSVKessanshoOutputEdit
                                     ' Total rows go to KingakuTotal##, the others to
                                     ' Kingaku##. Blank or non-numeric amounts leave the cell
                                     ' empty. For example, 1234567 prints as 1,234,567.
-                                    report.Text(String.Format("Kingaku{0}{1:00}", If(killUnderline, "Total", ""), rowCount), RSetFormat(CDec(line(1)), "###,###,###,###,##0", 19, True))
+                                    report.Text(String.Format("Kingaku{0}{1:00}", If(isGokeiKamoku, "Total", ""), rowCount), RSetFormat(CDec(line(1)), "###,###,###,###,##0", 19, True))
                                 End If
                             Case "2"
                                 '★ 摘要内容行の場合
@@ -171,7 +171,7 @@ Public Class ZaiKsCSVKessanshoOutputEdit
 
                         ' Every row sets its underline explicitly. PageInit hides all 61
                         ' underlines so that unused rows stay blank.
-                        report.Visible(String.Format("UnderLine{0:00}", rowCount), killUnderline) '線の表示/非表示切り替え
+                        report.Visible(String.Format("UnderLine{0:00}", rowCount), isGokeiKamoku) '線の表示/非表示切り替え
                         rowCount += 1
 
                     Else
