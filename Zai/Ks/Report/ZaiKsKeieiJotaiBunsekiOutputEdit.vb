@@ -712,14 +712,14 @@ Public Class ZaiKsKeieiJotaiBunsekiOutputEdit : Inherits ZaiFwEditBase
         Next
 
         '参考データ
-        For Each GEChousei As CZaiKsBunsekihyoData.C_ZaiKsBunsekihyoRow In CType(customInfo.BunsekiHyoData.C_ZaiKsBunsekihyo.Select("HyoKbn=3", "GyoRenban"), CZaiKsBunsekihyoData.C_ZaiKsBunsekihyoRow())
+        For Each bunsekihHyoRow As CZaiKsBunsekihyoData.C_ZaiKsBunsekihyoRow In CType(customInfo.BunsekiHyoData.C_ZaiKsBunsekihyo.Select("HyoKbn=3", "GyoRenban"), CZaiKsBunsekihyoData.C_ZaiKsBunsekihyoRow())
             ' HyoKbn 3 reference rows fill only the amount columns, Z (prior) and AA
             ' (current). Zero amounts stay blank.
-            If GEChousei.ZenkiKingaku <> Nothing Then
-                xls.Cell("Z" & GEChousei.GyoRenban).Value = GEChousei.ZenkiKingaku
+            If bunsekihHyoRow.ZenkiKingaku <> Nothing Then
+                xls.Cell("Z" & bunsekihHyoRow.GyoRenban).Value = bunsekihHyoRow.ZenkiKingaku
             End If
-            If GEChousei.TokiKingaku <> Nothing Then
-                xls.Cell("AA" & GEChousei.GyoRenban).Value = GEChousei.TokiKingaku
+            If bunsekihHyoRow.TokiKingaku <> Nothing Then
+                xls.Cell("AA" & bunsekihHyoRow.GyoRenban).Value = bunsekihHyoRow.TokiKingaku
             End If
         Next
 
