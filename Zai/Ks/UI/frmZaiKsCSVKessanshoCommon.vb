@@ -76,15 +76,15 @@ Public Class frmZaiKsCSVKessanshoCommon
     ' ----------------------------------------------------------------------------------------------------
     Private Sub Preview()
         Try
-            Dim kindaimonsaki As String = String.Empty
+            Dim fileNameSuffix As String = String.Empty
             Dim JpEra As JapaneseEra = New DateUtil().ToJapaneseEra(UserContext.Komonsaki.FromJigyoNendo)
             ' Control characters and <>:"/\|?* are removed so the client name can be part of a
             ' file name, giving "_{name}_{era}{year}年度". For example, "A/B" becomes "AB".
-            kindaimonsaki = String.Format("_{0}_{1}{2}年度", System.Text.RegularExpressions.Regex.Replace(UserContext.Komonsaki.Name, "[\x00-\x1f<>:""/\\|?*]", ""), JpEra.Era, JpEra.Year)
+            fileNameSuffix = String.Format("_{0}_{1}{2}年度", System.Text.RegularExpressions.Regex.Replace(UserContext.Komonsaki.Name, "[\x00-\x1f<>:""/\\|?*]", ""), JpEra.Era, JpEra.Year)
             'フォルダー管理マスター取得
             Dim logicGw As New Framework.UI.ServiceGateway.FwkFolderSettingLogicGW
             '格納フォルダパス取得
-            Dim importDir As String = System.IO.Path.Combine(logicGw.GetFolderPath(UserContext, "ExportFolderPath"), String.Format("{0}\財務分析\HOT010_3.0{1}.csv", UserContext.Komonsaki.KomonsakiID, kindaimonsaki))
+            Dim importDir As String = System.IO.Path.Combine(logicGw.GetFolderPath(UserContext, "ExportFolderPath"), String.Format("{0}\財務分析\HOT010_3.0{1}.csv", UserContext.Komonsaki.KomonsakiID, fileNameSuffix))
             'ファイルがあるかチェック
             If Not System.IO.File.Exists(importDir) Then
                 UIUtil.ShowMessage(UserContext, "Zai_Err_CSVKessanNoData", "", "", "", "", "", "")
