@@ -266,10 +266,10 @@ Partial Public Class frmZaiKsChukiInput
 
         Try
 
-            Dim btlz As New ServiceGateway.ZaiKsChukiInputBusinessLogicGW
+            Dim logicGw As New ServiceGateway.ZaiKsChukiInputBusinessLogicGW
             ' SF5 is enabled only for sub item nodes whose ItemKbn is "0" (see SetFunctionText),
             ' so m_NodeKey(1) holds a numeric ShoKomokuID in the filter below.
-            Dim baseData As Zai.Fw.Data.ZaiKessanshoChukiShoGenponData = btlz.GetZaiKessanshoChukiShoGenponData(m_ParentUserContext)
+            Dim baseData As Zai.Fw.Data.ZaiKessanshoChukiShoGenponData = logicGw.GetZaiKessanshoChukiShoGenponData(m_ParentUserContext)
 
             Dim sortZaiKessanshoChukiShoGenponDT As DataView = baseData.M_ZaiKessanshoChukiShoGenpon.DefaultView
             sortZaiKessanshoChukiShoGenponDT.RowFilter = "DaiKomokuID = " & m_NodeKey(0) & " AND ShoKomokuID = " & m_NodeKey(1)
@@ -329,7 +329,7 @@ Partial Public Class frmZaiKsChukiInput
 
             If Framework.UI.UIUtil.ShowMessage(m_ParentUserContext, MessageZaiConBackDefaultAll) = Windows.Forms.DialogResult.Yes Then
 
-                Dim btlz As New ServiceGateway.ZaiKsChukiInputBusinessLogicGW
+                Dim logicGw As New ServiceGateway.ZaiKsChukiInputBusinessLogicGW
 
                 Dim resetFlg As Boolean = False
                 Dim deleteFlg As Boolean = False
@@ -379,7 +379,7 @@ Partial Public Class frmZaiKsChukiInput
                     Next
 
                     '単体の大項目データの内容を初期値に戻す
-                    Dim daiKomokuInitData As Zai.Fw.Data.ZaiKessanshoChukiDaiGenponData = btlz.GetZaiKessanshoChukiDaiGenponData(m_ParentUserContext)
+                    Dim daiKomokuInitData As Zai.Fw.Data.ZaiKessanshoChukiDaiGenponData = logicGw.GetZaiKessanshoChukiDaiGenponData(m_ParentUserContext)
                     For i As Integer = 0 To daiKomokuInitData.M_ZaiKessanshoChukiDaiGenpon.Count - 1
 
                         Dim daiKomokuData As Zai.Fw.Data.ZaiKessanshoChukiDaiData.M_ZaiKessanshoChukiDaiRow _
@@ -406,7 +406,7 @@ Partial Public Class frmZaiKsChukiInput
                     Next
 
                     '単体の小項目データの内容を初期値に戻す
-                    Dim shoKomokuInitData As Zai.Fw.Data.ZaiKessanshoChukiShoGenponData = btlz.GetZaiKessanshoChukiShoGenponData(m_ParentUserContext)
+                    Dim shoKomokuInitData As Zai.Fw.Data.ZaiKessanshoChukiShoGenponData = logicGw.GetZaiKessanshoChukiShoGenponData(m_ParentUserContext)
 
                     For i As Integer = 0 To shoKomokuInitData.M_ZaiKessanshoChukiShoGenpon.Count - 1
 
@@ -435,7 +435,7 @@ Partial Public Class frmZaiKsChukiInput
                     ' are still restored below. Only rows found by ID are updated. DisplayOrder
                     ' and RangaiKbn stay as they are, and items without a default row are
                     ' untouched.
-                    Dim daiKomokuInitData As Zai.Fw.Data.ZaiKessanshoChukiDaiGenponData = btlz.GetZaiKessanshoChukiDaiGenponData(m_ParentUserContext)
+                    Dim daiKomokuInitData As Zai.Fw.Data.ZaiKessanshoChukiDaiGenponData = logicGw.GetZaiKessanshoChukiDaiGenponData(m_ParentUserContext)
 
                     ' 大項目のデータを抽出
                     Dim BackDaiKomokuData As Zai.Fw.Data.ZaiKessanshoChukiDaiGenponData.M_ZaiKessanshoChukiDaiGenponRow() _
@@ -466,7 +466,7 @@ Partial Public Class frmZaiKsChukiInput
                         sortZaiKessanshoChukiDaiData.RowFilter = ""
                     Next
 
-                    Dim shoKomokuInitData As Zai.Fw.Data.ZaiKessanshoChukiShoGenponData = btlz.GetZaiKessanshoChukiShoGenponData(m_ParentUserContext)
+                    Dim shoKomokuInitData As Zai.Fw.Data.ZaiKessanshoChukiShoGenponData = logicGw.GetZaiKessanshoChukiShoGenponData(m_ParentUserContext)
                     Dim sortZaiKessanshoChukiShoData As DataView = m_ZaiKessanshoChukiShoDT.M_ZaiKessanshoChukiSho.DefaultView
 
                     ' 項目の存在する行を更新
@@ -896,15 +896,15 @@ Partial Public Class frmZaiKsChukiInput
         End If
 
         ' 流動資産
-        Dim kasshoFuUnkaishi As Decimal
-        kasshoFuUnkaishi = 0
+        Dim rangeRyudoShisan As Decimal
+        rangeRyudoShisan = 0
         ' Kingaku1 adds the RangeRyudoShisan accounts whose YosoKbn ends in 5 or 6 to the
         ' KashidaoreRyudoShisan and ChoshufunoRyudoShisan balances. For example, 100 + 40 + 10 + 5
         ' = 155.
-        kasshoFuUnkaishi = GetAppointZandakaYoso("RangeRyudoShisan", "5", rangaiTsukisu)
-        kasshoFuUnkaishi += GetAppointZandakaYoso("RangeRyudoShisan", "6", rangaiTsukisu)
-        kasshoFuUnkaishi += GetAppointZandaka("KashidaoreRyudoShisan")
-        kasshoFuUnkaishi += GetAppointZandaka("ChoshufunoRyudoShisan")
+        rangeRyudoShisan = GetAppointZandakaYoso("RangeRyudoShisan", "5", rangaiTsukisu)
+        rangeRyudoShisan += GetAppointZandakaYoso("RangeRyudoShisan", "6", rangaiTsukisu)
+        rangeRyudoShisan += GetAppointZandaka("KashidaoreRyudoShisan")
+        rangeRyudoShisan += GetAppointZandaka("ChoshufunoRyudoShisan")
 
         ' 固定資産
         Dim rangeKoteiShisan As Decimal
@@ -913,7 +913,7 @@ Partial Public Class frmZaiKsChukiInput
         rangeKoteiShisan = GetAppointZandakaYoso("RangeKoteiShisan", "6", rangaiTsukisu)
         rangeKoteiShisan += GetAppointZandaka("KashidaoreKoteiShisan")
 
-        m_RangaiCtl.Kingaku1Text = kasshoFuUnkaishi
+        m_RangaiCtl.Kingaku1Text = rangeRyudoShisan
         m_RangaiCtl.Kingaku2Text = rangeKoteiShisan
 
     End Sub
@@ -944,17 +944,17 @@ Partial Public Class frmZaiKsChukiInput
         ' Kingaku1 above takes the accounts ending in 1. Kingaku2 adds those ending in 2 to
         ' IkkatsuGenkaShokyakuRuikei, and Kingaku3 adds those ending in 3 to
         ' IkkatsuGensonsonshitsuRuikei.
-        Dim yukeiShisanSpareBaseTanaoroshiZoka As Decimal
-        yukeiShisanSpareBaseTanaoroshiZoka = 0
-        yukeiShisanSpareBaseTanaoroshiZoka = GetAppointZandakaYoso("RangeYukeiKoteiShisan", "2", rangaiTsukisu)
-        yukeiShisanSpareBaseTanaoroshiZoka += GetAppointZandaka("IkkatsuGenkaShokyakuRuikei")
-        m_RangaiCtl.Kingaku2Text = yukeiShisanSpareBaseTanaoroshiZoka
+        Dim genkaShokyakuRuikei As Decimal
+        genkaShokyakuRuikei = 0
+        genkaShokyakuRuikei = GetAppointZandakaYoso("RangeYukeiKoteiShisan", "2", rangaiTsukisu)
+        genkaShokyakuRuikei += GetAppointZandaka("IkkatsuGenkaShokyakuRuikei")
+        m_RangaiCtl.Kingaku2Text = genkaShokyakuRuikei
 
-        Dim yukeiShisanSpareBaseSonshitsuKeijo As Decimal
-        yukeiShisanSpareBaseSonshitsuKeijo = 0
-        yukeiShisanSpareBaseSonshitsuKeijo = GetAppointZandakaYoso("RangeYukeiKoteiShisan", "3", rangaiTsukisu)
-        yukeiShisanSpareBaseSonshitsuKeijo += GetAppointZandaka("IkkatsuGensonsonshitsuRuikei")
-        m_RangaiCtl.Kingaku3Text = yukeiShisanSpareBaseSonshitsuKeijo
+        Dim gensonSonshitsuRuikei As Decimal
+        gensonSonshitsuRuikei = 0
+        gensonSonshitsuRuikei = GetAppointZandakaYoso("RangeYukeiKoteiShisan", "3", rangaiTsukisu)
+        gensonSonshitsuRuikei += GetAppointZandaka("IkkatsuGensonsonshitsuRuikei")
+        m_RangaiCtl.Kingaku3Text = gensonSonshitsuRuikei
 
     End Sub
 
@@ -978,7 +978,7 @@ Partial Public Class frmZaiKsChukiInput
     Private Function GetAppointZandaka(ByVal yosoShikibetsuID As String) As Decimal
 
         Dim kanjyouLogic As New Fw.UI.ServiceGateway.ZaiFwKanjoKamokuLogicGW
-        Dim kasshoFuLogic As New Fw.UI.ServiceGateway.ZaiFwTsukisuCalcLogicGW
+        Dim TsukisuLogic As New Fw.UI.ServiceGateway.ZaiFwTsukisuCalcLogicGW
 
         Dim returnVal As Decimal = 0
         Dim kamokuData As Fw.Data.ZaiKanjoKamokuData = kanjyouLogic.GetKamokuDataByYosoShikibetsuID(m_ParentUserContext, yosoShikibetsuID)
@@ -987,7 +987,7 @@ Partial Public Class frmZaiKsChukiInput
             '表示月数の取得
             Dim InputHolderTsuki As Integer = GetInputHolderTsuki()
             Dim rangaiTsukisu As Integer
-            Dim TsukiData As Fw.Data.CZaiTsukisuData = kasshoFuLogic.GetTsukiInfo(m_ParentUserContext)
+            Dim TsukiData As Fw.Data.CZaiTsukisuData = TsukisuLogic.GetTsukiInfo(m_ParentUserContext)
             Dim TsukiSortView As DataView = TsukiData.C_ZaiTsukisu.DefaultView
             TsukiSortView.RowFilter = "Tsuki = " & InputHolderTsuki & " AND KiKbn = " & Framework.Library.NullReplace.NInt(Fw.Data.ZaiFwConst.KiKbn.KessanKi)
             rangaiTsukisu = 0
@@ -1907,12 +1907,12 @@ Partial Public Class frmZaiKsChukiInput
 
         Dim selectDaiRows() As DataRow
         Dim daiKomokuID As Integer
-        Dim btlz As New ServiceGateway.ZaiKsChukiInputBusinessLogicGW
+        Dim logicGw As New ServiceGateway.ZaiKsChukiInputBusinessLogicGW
         Dim selectShoRows() As DataRow
         Dim shoKomokuID As Integer
 
         '大項目のチェック
-        Dim daiKomokuInitData As Zai.Fw.Data.ZaiKessanshoChukiDaiGenponData = btlz.GetZaiKessanshoChukiDaiGenponData(m_ParentUserContext)
+        Dim daiKomokuInitData As Zai.Fw.Data.ZaiKessanshoChukiDaiGenponData = logicGw.GetZaiKessanshoChukiDaiGenponData(m_ParentUserContext)
         ' Any main item whose DaiKomokuID has no default row for this JimushoID makes the result
         ' True, and names and contents are not compared.
         For i As Integer = 0 To m_ZaiKessanshoChukiDaiDT.M_ZaiKessanshoChukiDai.Count - 1
@@ -1924,7 +1924,7 @@ Partial Public Class frmZaiKsChukiInput
         Next
 
         '小項目のチェック
-        Dim shoKomokuInitData As Zai.Fw.Data.ZaiKessanshoChukiShoGenponData = btlz.GetZaiKessanshoChukiShoGenponData(m_ParentUserContext)
+        Dim shoKomokuInitData As Zai.Fw.Data.ZaiKessanshoChukiShoGenponData = logicGw.GetZaiKessanshoChukiShoGenponData(m_ParentUserContext)
         ' The same check applies to each DaiKomokuID and ShoKomokuID pair.
         For i As Integer = 0 To m_ZaiKessanshoChukiShoDT.M_ZaiKessanshoChukiSho.Count - 1
             daiKomokuID = m_ZaiKessanshoChukiShoDT.M_ZaiKessanshoChukiSho(i).DaiKomokuID
