@@ -111,13 +111,13 @@ Public Class frmZaiKsChushoKaikeiYoryoCheckListOutput
 
             '2009/02/18 ADD Start Ver.24 印刷部数 -->
             '印刷対象判断のフラグ
-            Dim chkReportKahoukin As Boolean = (NullReplace.NInt(m_ReportList.Tables(0).Rows(0).Item("etc1")) > 0)
+            Dim chkReportCheckList As Boolean = (NullReplace.NInt(m_ReportList.Tables(0).Rows(0).Item("etc1")) > 0)
 
             ' Ver.31 の場合、保証料割引帳票
             Dim chkReporthoshouryou As Boolean = (isLicence31 AndAlso NullReplace.NInt(m_ReportList.Tables(0).Rows(1).Item("etc1")) > 0)
 
             '印刷対象判断
-            If (Not chkReportKahoukin) AndAlso (Not chkReporthoshouryou) Then
+            If (Not chkReportCheckList) AndAlso (Not chkReporthoshouryou) Then
                 ' Nothing is printed when every copy count is zero.
                 UIUtil.ShowInfomationMessage("印刷する帳表を指定してください。", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Information, False)
                 Return
@@ -131,7 +131,7 @@ Public Class frmZaiKsChushoKaikeiYoryoCheckListOutput
             ' value.
             Dim rData As Data.ZaiKsChushoKaikeiOutputResultData = rLogic.CreateReportData( _
                     UserContext, txtTeishutsuDate.Era, txtTeishutsuDate.Year, txtTeishutsuDate.Month, _
-                    txtTeishutsuDate.Day, chkReportKahoukin, chkReporthoshouryou)
+                    txtTeishutsuDate.Day, chkReportCheckList, chkReporthoshouryou)
 
             Dim sgyInfoCollection As New OutputInfoCollection
             ' One output entry covers both forms; which forms are filled is decided by the two
