@@ -167,13 +167,13 @@ Public Class frmZaiKsInputShiji
 
                 ElseIf optKessanKbn1.Checked Then
                     result.C_ZaiTsukisu.DefaultView.RowFilter = "Yukokbn = True"
-                    Dim intYuukouKbn As Integer = 0
-                    intYuukouKbn = result.C_ZaiTsukisu.DefaultView.Count
+                    Dim intYuukouCnt As Integer = 0
+                    intYuukouCnt = result.C_ZaiTsukisu.DefaultView.Count
                     ' Interim needs at least 6 valid months. The From month becomes the sixth one,
                     ' counted by SortNumber. With fewer than 6 it is cleared.
-                    If intYuukouKbn < 6 Then
+                    If intYuukouCnt < 6 Then
                         uclFromOutputMonth.Value = Nothing
-                    ElseIf 6 <= intYuukouKbn Then
+                    ElseIf 6 <= intYuukouCnt Then
                         result.C_ZaiTsukisu.DefaultView.RowFilter = "SortNumber = 6"
                         uclFromOutputMonth.Value = result.C_ZaiTsukisu.DefaultView.Item(0).Item(2)
                     End If
