@@ -933,8 +933,8 @@ Public Class frmZaiKsKabunushiShihon
         ' Rebuilds row 21 and the total columns from the sheet text, then refreshes the difference
         ' row. It runs when editing starts in a cell and after the amount import, not when an edit
         ' is committed.
-        Dim HokuNumLineSum As Decimal
-        Dim HokuNumLineSum1 As Decimal
+        Dim totalColumnSum0 As Decimal
+        Dim totalColumnSum1 As Decimal
         Dim totalColumnSum2 As Decimal
         Dim totalColumnSum3 As Decimal
         Dim totalColumnSum4 As Decimal
@@ -952,8 +952,8 @@ Public Class frmZaiKsKabunushiShihon
             For i As Integer = OneRow To TwentyRow
                 ' Every partial sum goes through DecimalUtil.CutDecimal with the limits
                 ' ±9,999,999,999,999, the same limits this class uses for every amount.
-                HokuNumLineSum = DecimalUtil.CutDecimal(HokuNumLineSum + NullReplace.NDec(shtKessanshoKabunushi.Item(AColumn, i).Text), 9999999999999D, -9999999999999D)                       '資本金
-                HokuNumLineSum1 = DecimalUtil.CutDecimal(HokuNumLineSum1 + NullReplace.NDec(shtKessanshoKabunushi.Item(BColumn, i).Text), 9999999999999D, -9999999999999D)                     '資本剰余金　資本準備金
+                totalColumnSum0 = DecimalUtil.CutDecimal(totalColumnSum0 + NullReplace.NDec(shtKessanshoKabunushi.Item(AColumn, i).Text), 9999999999999D, -9999999999999D)                       '資本金
+                totalColumnSum1 = DecimalUtil.CutDecimal(totalColumnSum1 + NullReplace.NDec(shtKessanshoKabunushi.Item(BColumn, i).Text), 9999999999999D, -9999999999999D)                     '資本剰余金　資本準備金
                 totalColumnSum2 = DecimalUtil.CutDecimal(totalColumnSum2 + NullReplace.NDec(shtKessanshoKabunushi.Item(CColumn, i).Text), 9999999999999D, -9999999999999D)                     'その他資本剰余金
                 totalColumnSum3 = DecimalUtil.CutDecimal(totalColumnSum3 + NullReplace.NDec(shtKessanshoKabunushi.Item(EColumn, i).Text), 9999999999999D, -9999999999999D)
                 totalColumnSum4 = DecimalUtil.CutDecimal(totalColumnSum4 + NullReplace.NDec(shtKessanshoKabunushi.Item(FColumn, i).Text), 9999999999999D, -9999999999999D)
@@ -965,8 +965,8 @@ Public Class frmZaiKsKabunushiShihon
                 totalColumnSum11 = DecimalUtil.CutDecimal(totalColumnSum11 + NullReplace.NDec(shtKessanshoKabunushi.Item(OColumn, i).Text), 9999999999999D, -9999999999999D)
             Next
 
-            shtKessanshoKabunushi.Item(AColumn, TwentyOneRow).Text = NullReplace.NStr(HokuNumLineSum)
-            shtKessanshoKabunushi.Item(BColumn, TwentyOneRow).Text = NullReplace.NStr(HokuNumLineSum1)
+            shtKessanshoKabunushi.Item(AColumn, TwentyOneRow).Text = NullReplace.NStr(totalColumnSum0)
+            shtKessanshoKabunushi.Item(BColumn, TwentyOneRow).Text = NullReplace.NStr(totalColumnSum1)
             shtKessanshoKabunushi.Item(CColumn, TwentyOneRow).Text = NullReplace.NStr(totalColumnSum2)
             shtKessanshoKabunushi.Item(EColumn, TwentyOneRow).Text = NullReplace.NStr(totalColumnSum3)
             shtKessanshoKabunushi.Item(FColumn, TwentyOneRow).Text = NullReplace.NStr(totalColumnSum4)
