@@ -18,14 +18,14 @@ Public Class frmZaiKsKeieiJotaiBunsekiOutput
             Dim tsuki As CZaiTsukisuExpansionData = logicGW.GetTsukiInfoEx(UserContext, _
                                                                             1).TsukisuExpansionDs
             ' Both defaults stay 0 when no valid month rows come back.
-            Dim minature As Integer = 0
+            Dim min As Integer = 0
             Dim max As Integer = 0
 
             ' The first valid row by KikanFrom ascending is the earliest month, which becomes the
             ' default start.
             Dim datarows() As DataRow = tsuki.C_ZaiTsukisuExpansion.Select("YukoKbn=True", "KikanFrom ASC")
             If datarows.Length <> 0 Then
-                minature = NInt(datarows(0)("Tsuki"))
+                min = NInt(datarows(0)("Tsuki"))
             End If
 
             ' The default end is the row with the highest Tsukisu among valid Kikbn=1 rows.
@@ -35,7 +35,7 @@ Public Class frmZaiKsKeieiJotaiBunsekiOutput
                 max = NInt(datarows(0)("Tsuki"))
             End If
 
-            uclFromShukeiKikan.DBValue = minature
+            uclFromShukeiKikan.DBValue = min
             uclToShukeiKikan.DBValue = max
 
             'Controlの初期値設定
