@@ -417,7 +417,7 @@ Public Class frmZaiKsKyakuchuInput
         Dim wkZaiKanjoKamokuDataUra As ZaiKanjoKamokuData
         Dim wkZaiKamokuLogic As ZaiFwKanjoKamokuLogicGW
         Dim wkFrom As CZaiTsukisuData
-        Dim ZaiKanjoKamokuGW As ZaiFwTsukisuCalcLogicGW
+        Dim wkZaiTsukisuLogic As ZaiFwTsukisuCalcLogicGW
         Dim wkKiKbn As Integer
         Dim wkAlphaWhere As String
         Dim wkContext As Framework.Data.UserContextData
@@ -461,15 +461,15 @@ Public Class frmZaiKsKyakuchuInput
         End Select
 
         '入力された期区分により、月を取得する
-        ZaiKanjoKamokuGW = New ZaiFwTsukisuCalcLogicGW
+        wkZaiTsukisuLogic = New ZaiFwTsukisuCalcLogicGW
         ' KiKbn 1 is used for the current-period editors and 2 for the prior-period editors, both
         ' for the month table and for the balance query.
         Select Case controlName
             Case "txtKyakuchuKanjoKingaku1", "txtKyakuchuKanjoKingaku2"
-                wkFrom = ZaiKanjoKamokuGW.GetTsukiInfo(wkContext, 1)
+                wkFrom = wkZaiTsukisuLogic.GetTsukiInfo(wkContext, 1)
                 wkKiKbn = 1
             Case "txtKyakuchuKanjoZenkiKingaku1", "txtKyakuchuKanjoZenkiKingaku2"
-                wkFrom = ZaiKanjoKamokuGW.GetTsukiInfo(wkContext, 2)
+                wkFrom = wkZaiTsukisuLogic.GetTsukiInfo(wkContext, 2)
                 wkKiKbn = 2
         End Select
 
