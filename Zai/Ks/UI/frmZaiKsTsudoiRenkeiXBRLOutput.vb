@@ -52,7 +52,7 @@ Public Class frmZaiKsTsudoiRenkeiXBRLOutput
 
     Private Sub XBRLFileMake()
 
-        Dim Kessanmatuputu As String
+        Dim genponFilePath As String
         Dim oUserContext As UserContextData = UserContext
         Dim xmlDoc As New XmlDocument
         Dim nodeContent As XmlElement
@@ -63,11 +63,11 @@ Public Class frmZaiKsTsudoiRenkeiXBRLOutput
         m_DssFolderPath = PathInfo.GetDssServerRootPath()
 
         '原本ファイル存在チェック
-        Kessanmatuputu = m_DssFolderPath & "EdnetBunseki.XTX"
+        genponFilePath = m_DssFolderPath & "EdnetBunseki.XTX"
 
         ' Nothing is generated unless the original template file exists, since it is the base
         ' the generated data is merged into.
-        If System.IO.File.Exists(Kessanmatuputu) = False Then
+        If System.IO.File.Exists(genponFilePath) = False Then
             UIUtil.ShowErrorMessage(String.Format("XBRL決算書出力中にエラーが発生しました。{0}申告の原本ファイルが存在せず、環境が不正です。", vbCrLf), MessageBoxButtons.OK, MessageBoxIcon.Error, False)
             Exit Sub
         End If
@@ -138,7 +138,7 @@ Public Class frmZaiKsTsudoiRenkeiXBRLOutput
         Dim sw As System.IO.StreamWriter = Nothing
         Try
             '２つのXMLディクメントをマージしてひとつに
-            xmlDoc.Load(Kessanmatuputu)
+            xmlDoc.Load(genponFilePath)
 
             If Not xmlDocKess Is Nothing Then
                 ' If the original file has no CONTENTS element, nodeContent is Nothing and the
