@@ -515,12 +515,12 @@ Public Class frmZaiKsYakuin
             dvZaiKsYakuin.RowFilter = "NOT (" & String.Join(" OR ", CmbItems.ToArray) & ")"
 
 
-            Dim KeyGnc1 As String = "PostName"               '役職名選択項目
-            Dim KeyGnc2 As String = "YakuinName"               '役員名選択項目
+            Dim PostNameField As String = "PostName"               '役職名選択項目
+            Dim YakuinNameField As String = "YakuinName"               '役員名選択項目
             ' The quoted data uses PostName and YakuinName, unlike the statement data. GetData
             ' reads cell Text and not the bound fields, so saving works with either binding.
-            Me.shtKessanshoYakuin.Columns(0).DataField = KeyGnc1
-            Me.shtKessanshoYakuin.Columns(1).DataField = KeyGnc2
+            Me.shtKessanshoYakuin.Columns(0).DataField = PostNameField
+            Me.shtKessanshoYakuin.Columns(1).DataField = YakuinNameField
 
             Dim dvZaiKsKansayaku As New DataView
             ' The data is fetched a second time so the auditor sheet gets its own table. Both
@@ -530,8 +530,8 @@ Public Class frmZaiKsYakuin
             dvZaiKsKansayaku = YakuinData.M_CmmKomonsakiYakuinInfo.DefaultView
 
             dvZaiKsKansayaku.RowFilter = String.Join(" OR ", CmbItems.ToArray)
-            Me.shtKessanshoKansayaku.Columns(0).DataField = KeyGnc1
-            Me.shtKessanshoKansayaku.Columns(1).DataField = KeyGnc2
+            Me.shtKessanshoKansayaku.Columns(0).DataField = PostNameField
+            Me.shtKessanshoKansayaku.Columns(1).DataField = YakuinNameField
             Dim CtrlFc1 As System.Windows.Forms.Control
             CtrlFc1 = Me.ActiveControl
             ' Focus is moved off the sheets while their DataSource is swapped. The control
@@ -696,7 +696,7 @@ Public Class frmZaiKsYakuin
     Private Sub CmbCellSettei(ByVal parentUserContext As UserContextData)
         Dim uclsZaiKsYakuin As ZaiKsYakuinBusinessLogicGW = New ZaiKsYakuinBusinessLogicGW
         Dim dataYakuin As ZaiKbnNameInfoData
-        Dim KeyGnc As String = Nothing
+        Dim KbnItemName As String = Nothing
         Dim zaiKbnNameRow1 As DataRowView
         Dim zaiKbnNameRow2 As DataRowView
         Dim dvZaiKsYakuin As New DataView
@@ -708,8 +708,8 @@ Public Class frmZaiKsYakuin
         dvZaiKsYakuin.RowFilter = "KbnNameID = 61"
         dvZaiKsYakuin.Sort = "KbnNameItemID ASC"
         For Each zaiKbnNameRow1 In dvZaiKsYakuin
-            KeyGnc = CStr(zaiKbnNameRow1.Item("KbnNameItemName1"))
-            m_CmbCell1.Items.Add(KeyGnc)
+            KbnItemName = CStr(zaiKbnNameRow1.Item("KbnNameItemName1"))
+            m_CmbCell1.Items.Add(KbnItemName)
             Me.shtKessanshoYakuin.CellPosition = New Position(0, 0)
 
         Next
@@ -720,8 +720,8 @@ Public Class frmZaiKsYakuin
         dvZaiKsKansayaku.RowFilter = "KbnNameID = 62"
         dvZaiKsKansayaku.Sort = "KbnNameItemID ASC"
         For Each zaiKbnNameRow2 In dvZaiKsKansayaku
-            KeyGnc = CStr(zaiKbnNameRow2.Item("KbnNameItemName1"))
-            m_CmbCell2.Items.Add(KeyGnc)
+            KbnItemName = CStr(zaiKbnNameRow2.Item("KbnNameItemName1"))
+            m_CmbCell2.Items.Add(KbnItemName)
             Me.shtKessanshoKansayaku.CellPosition = New Position(0, 0)
 
         Next
