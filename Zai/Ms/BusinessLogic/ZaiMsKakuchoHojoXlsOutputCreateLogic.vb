@@ -86,7 +86,7 @@ Public Class ZaiMsKakuchoHojoXlsOutputCreateLogic
         For Each fukaKamokuSetteiRow In foundKamokuSetteiRows
             Dim hojoKamokuMsData As ZaiHojoKamokuData.M_ZaiHojoKamokuRow()
             Dim kanjoKamokuMsData As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow
-            Dim kamokuGaisetsu As String
+            Dim kamokuFilter As String
             Dim hojoKamokuFilter As String
             Dim kakuchoHojoKus As ZaiKakuchoHojoKusData.M_ZaiKakuchoHojoKusRow
             Dim kakuchoKanjoKus As ZaiKakuchoKanjoKusData.M_ZaiKakuchoKanjoKusRow
@@ -144,10 +144,10 @@ Public Class ZaiMsKakuchoHojoXlsOutputCreateLogic
 
             Else
                 'フィルタ文字列作成
-                kamokuGaisetsu = "KamokuNaibuID = " & fukaKamokuSetteiRow.KamokuNaibuID
+                kamokuFilter = "KamokuNaibuID = " & fukaKamokuSetteiRow.KamokuNaibuID
 
                 '拡張補助項目情報取得①
-                hojoKamokuFilter = kamokuGaisetsu & " AND HojoNaibuID <> 0"
+                hojoKamokuFilter = kamokuFilter & " AND HojoNaibuID <> 0"
                 ' Rows with HojoNaibuID 0 are left out of the listing.
                 hojoKamokuMsData = CType(inputData.ZaiHojoKamokuDs.M_ZaiHojoKamoku.Select(hojoKamokuFilter), ZaiHojoKamokuData.M_ZaiHojoKamokuRow())
 
