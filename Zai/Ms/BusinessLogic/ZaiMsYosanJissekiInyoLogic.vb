@@ -57,8 +57,8 @@ Public Class ZaiMsYosanJissekiInyoLogic
 
         Dim newRow As CZaiKamokuYosanData.C_ZaiKamokuYosanRow       '科目繰越金
 
-        Dim sdzLogic As New ZaiFw2ZandakaLogic                   '関数残高ロジッククラス
-        Dim sdzYawData As New CZaiKamokuZandakaData               '科目残高データ
+        Dim zandakaLogic As New ZaiFw2ZandakaLogic                   '関数残高ロジッククラス
+        Dim zandakaData As New CZaiKamokuZandakaData               '科目残高データ
 
         Dim kamokuData() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
 
@@ -68,7 +68,7 @@ Public Class ZaiMsYosanJissekiInyoLogic
         Dim retTsukiInfo As CZaiTsukisuData
         Dim Tsukisu As Integer
 
-        Dim KikYuKamokuNaibuID As Integer
+        Dim kamokuNaibuID As Integer
         Dim rows() As System.Data.DataRow
 
         '勘定科目取得
@@ -93,14 +93,14 @@ Public Class ZaiMsYosanJissekiInyoLogic
                     Case 1 '前期実績推定値
 
                         '科目残高Read処理
-                        sdzYawData = sdzLogic.GetKamokuZandakaInfo(userContext, 2)
+                        zandakaData = zandakaLogic.GetKamokuZandakaInfo(userContext, 2)
 
                         '繰越金取得
                         For Each KamokuRow As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow In kanjyoKamoku.M_ZaiKanjoKamoku
 
-                            KikYuKamokuNaibuID = KamokuRow.KamokuNaibuID
+                            kamokuNaibuID = KamokuRow.KamokuNaibuID
                             '班分取得(前期:0,当期:1,前期過年度:2)
-                            kamokuData = CType(sdzYawData.C_ZaiKamokuZandaka.Select("KamokuNaibuID = " & KikYuKamokuNaibuID), CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow())
+                            kamokuData = CType(zandakaData.C_ZaiKamokuZandaka.Select("KamokuNaibuID = " & kamokuNaibuID), CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow())
 
                             ' An account with no balance row is left out of the result
                             ' entirely. When several balance rows match, only the first one is
@@ -150,9 +150,9 @@ Public Class ZaiMsYosanJissekiInyoLogic
                         ' two departments with 300 and 500 in month 4 give YosanGaku4 = 800.
                         For Each KamokuRow As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow In kanjyoKamoku.M_ZaiKanjoKamoku
 
-                            KikYuKamokuNaibuID = KamokuRow.KamokuNaibuID
+                            kamokuNaibuID = KamokuRow.KamokuNaibuID
                             Dim bumonYosanRows() As ZaiBumonYosanData.M_ZaiBumonYosanRow = _
-                                CType(ZaiBumonYosan.M_ZaiBumonYosan.Select("KamokuNaibuID = " & KikYuKamokuNaibuID & "AND kikbn = '1'"), ZaiBumonYosanData.M_ZaiBumonYosanRow())
+                                CType(ZaiBumonYosan.M_ZaiBumonYosan.Select("KamokuNaibuID = " & kamokuNaibuID & "AND kikbn = '1'"), ZaiBumonYosanData.M_ZaiBumonYosanRow())
 
                             '個数予算　銭単位　→　消費税なし
                             Dim Yosan1 As Decimal = 0
@@ -217,13 +217,13 @@ Public Class ZaiMsYosanJissekiInyoLogic
                     Case 2 '前期期首
 
                         '科目残高Read処理
-                        sdzYawData = sdzLogic.GetKamokuZandakaInfo(userContext, 1)
+                        zandakaData = zandakaLogic.GetKamokuZandakaInfo(userContext, 1)
 
                         For Each KamokuRow As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow In kanjyoKamoku.M_ZaiKanjoKamoku
 
-                            KikYuKamokuNaibuID = KamokuRow.KamokuNaibuID
+                            kamokuNaibuID = KamokuRow.KamokuNaibuID
                             '班分取得(前期:0,当期:1,前期過年度:2)
-                            kamokuData = CType(sdzYawData.C_ZaiKamokuZandaka.Select("KamokuNaibuID = " & KikYuKamokuNaibuID), CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow())
+                            kamokuData = CType(zandakaData.C_ZaiKamokuZandaka.Select("KamokuNaibuID = " & kamokuNaibuID), CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow())
 
                             If 0 < kamokuData.Length Then
 
@@ -260,9 +260,9 @@ Public Class ZaiMsYosanJissekiInyoLogic
                         ' columns are not assigned here.
                         For Each KamokuRow As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow In kanjyoKamoku.M_ZaiKanjoKamoku
 
-                            KikYuKamokuNaibuID = KamokuRow.KamokuNaibuID
+                            kamokuNaibuID = KamokuRow.KamokuNaibuID
                             Dim Yosan() As ZaiYosanData.M_ZaiYosanRow _
-                                = CType(ZaiYosan.M_ZaiYosan.Select("KamokuNaibuID = " & KikYuKamokuNaibuID & "AND kikbn = '1'"), _
+                                = CType(ZaiYosan.M_ZaiYosan.Select("KamokuNaibuID = " & kamokuNaibuID & "AND kikbn = '1'"), _
                                    ZaiYosanData.M_ZaiYosanRow())
 
                             newRow = KamokuInfo.C_ZaiKamokuYosan.NewC_ZaiKamokuYosanRow
@@ -293,8 +293,8 @@ Public Class ZaiMsYosanJissekiInyoLogic
                     Case 4 '当期実績見込み
                         Dim zaiTsukisuCalcLogic As New ZaiFwTsukisuCalcLogic           '予算期間ロジッククラス
                         Dim zenzanTsukiInfo As New CZaiTsukisuData
-                        Dim zenzanSdzYawData As New CZaiKamokuZandakaData               '科目残高データ
-                        Dim zentouSdzYawData As New CZaiKamokuZandakaData               '科目残高データ
+                        Dim zenzanZandakaData As New CZaiKamokuZandakaData               '科目残高データ
+                        Dim zentouZandakaData As New CZaiKamokuZandakaData               '科目残高データ
                         Dim tsukiRows() As CZaiTsukisuData.C_ZaiTsukisuRow
 
                         ' The month count is taken from the period table of kind 1, whatever
@@ -308,20 +308,20 @@ Public Class ZaiMsYosanJissekiInyoLogic
                         Tsukisu = tsukiRows(0).Tsukisu
 
                         '科目残高Read処理
-                        zenzanSdzYawData = sdzLogic.GetKamokuZandakaInfo(userContext, 1)
+                        zenzanZandakaData = zandakaLogic.GetKamokuZandakaInfo(userContext, 1)
 
-                        zentouSdzYawData = sdzLogic.GetKamokuZandakaInfo(userContext, 2)
+                        zentouZandakaData = zandakaLogic.GetKamokuZandakaInfo(userContext, 2)
                         '繰越金取得
                         For Each KamokuRow As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow In kanjyoKamoku.M_ZaiKanjoKamoku
 
-                            KikYuKamokuNaibuID = KamokuRow.KamokuNaibuID
+                            kamokuNaibuID = KamokuRow.KamokuNaibuID
                             '班分取得(前期:0,当期:1,前期過年度:2)
                             Dim kamokuDataZan() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
-                            kamokuDataZan = CType(zenzanSdzYawData.C_ZaiKamokuZandaka.Select("KamokuNaibuID = " & KikYuKamokuNaibuID), CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow())
+                            kamokuDataZan = CType(zenzanZandakaData.C_ZaiKamokuZandaka.Select("KamokuNaibuID = " & kamokuNaibuID), CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow())
 
                             '越期末データ
                             Dim kamokuDataTou() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
-                            kamokuDataTou = CType(zentouSdzYawData.C_ZaiKamokuZandaka.Select("KamokuNaibuID = " & KikYuKamokuNaibuID), CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow())
+                            kamokuDataTou = CType(zentouZandakaData.C_ZaiKamokuZandaka.Select("KamokuNaibuID = " & kamokuNaibuID), CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow())
 
                             ' A row is added when either balance source has the account. If
                             ' one source lacks it, that source's share of the months is not
@@ -365,13 +365,13 @@ Public Class ZaiMsYosanJissekiInyoLogic
                         ' These period and balance tables are local to this branch and are not
                         ' read after the loop.
                         zenzanTsukiInfo.C_ZaiTsukisu.Dispose()
-                        zenzanSdzYawData.C_ZaiKamokuZandaka.Dispose()
-                        zentouSdzYawData.C_ZaiKamokuZandaka.Dispose()
+                        zenzanZandakaData.C_ZaiKamokuZandaka.Dispose()
+                        zentouZandakaData.C_ZaiKamokuZandaka.Dispose()
 
                     Case 5 '当期実績見込み
                         Dim zaiTsukisuCalcLogic As New ZaiFwTsukisuCalcLogic           '予算期間ロジッククラス
                         Dim zaiTsukiInfo As New CZaiTsukisuData
-                        Dim kimatsuSdzYawData As New CZaiKamokuZandakaData               '科目残高データ
+                        Dim kimatsuZandakaData As New CZaiKamokuZandakaData               '科目残高データ
                         Dim tsukiRows() As CZaiTsukisuData.C_ZaiTsukisuRow
 
                         zaiTsukiInfo = zaiTsukisuCalcLogic.GetTsukiInfo(userContext, 1)
@@ -381,17 +381,17 @@ Public Class ZaiMsYosanJissekiInyoLogic
                         Tsukisu = tsukiRows(0).Tsukisu
 
                         '科目残高Read処理
-                        kimatsuSdzYawData = sdzLogic.GetKamokuZandakaInfo(userContext, 1)
+                        kimatsuZandakaData = zandakaLogic.GetKamokuZandakaInfo(userContext, 1)
 
                         '繰越金取得
                         For Each KamokuRow As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow In kanjyoKamoku.M_ZaiKanjoKamoku
 
-                            KikYuKamokuNaibuID = KamokuRow.KamokuNaibuID
+                            kamokuNaibuID = KamokuRow.KamokuNaibuID
                             '班分取得(前期:0,当期:1,前期過年度:2)
-                            kamokuData = CType(kimatsuSdzYawData.C_ZaiKamokuZandaka.Select("KamokuNaibuID = " & KikYuKamokuNaibuID), CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow())
+                            kamokuData = CType(kimatsuZandakaData.C_ZaiKamokuZandaka.Select("KamokuNaibuID = " & kamokuNaibuID), CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow())
 
                             '当期予算
-                            Dim Yosan() As ZaiYosanData.M_ZaiYosanRow = CType(ZaiYosan.M_ZaiYosan.Select("KamokuNaibuID = " & KikYuKamokuNaibuID & "AND kikbn = '1'"), ZaiYosanData.M_ZaiYosanRow())
+                            Dim Yosan() As ZaiYosanData.M_ZaiYosanRow = CType(ZaiYosan.M_ZaiYosan.Select("KamokuNaibuID = " & kamokuNaibuID & "AND kikbn = '1'"), ZaiYosanData.M_ZaiYosanRow())
 
                             ' Only accounts with a kind 1 balance row get a row. A budget row
                             ' on its own adds nothing.
@@ -425,18 +425,18 @@ Public Class ZaiMsYosanJissekiInyoLogic
 
                         zaiTsukisuCalcLogic = Nothing
                         zaiTsukiInfo.C_ZaiTsukisu.Dispose()
-                        kimatsuSdzYawData.C_ZaiKamokuZandaka.Dispose()
+                        kimatsuZandakaData.C_ZaiKamokuZandaka.Dispose()
 
                     Case 6 '前期予算
 
                         For Each KamokuRow As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow In kanjyoKamoku.M_ZaiKanjoKamoku
 
-                            KikYuKamokuNaibuID = KamokuRow.KamokuNaibuID
+                            kamokuNaibuID = KamokuRow.KamokuNaibuID
                             ' Same summing as kiKbn 1 case 6: all department budget rows with
                             ' kikbn '1' for the account, and a row of zeros when there are
                             ' none.
                             Dim bumonYosanRows() As ZaiBumonYosanData.M_ZaiBumonYosanRow = _
-                                CType(ZaiBumonYosan.M_ZaiBumonYosan.Select("KamokuNaibuID = " & KikYuKamokuNaibuID & "AND kikbn = '1'"), ZaiBumonYosanData.M_ZaiBumonYosanRow())
+                                CType(ZaiBumonYosan.M_ZaiBumonYosan.Select("KamokuNaibuID = " & kamokuNaibuID & "AND kikbn = '1'"), ZaiBumonYosanData.M_ZaiBumonYosanRow())
 
                             Dim Yosan1 As Decimal = 0
                             Dim Yosan2 As Decimal = 0
@@ -496,10 +496,10 @@ Public Class ZaiMsYosanJissekiInyoLogic
 
                         For Each KamokuRow As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow In kanjyoKamoku.M_ZaiKanjoKamoku
 
-                            KikYuKamokuNaibuID = KamokuRow.KamokuNaibuID
+                            kamokuNaibuID = KamokuRow.KamokuNaibuID
                             ' Same summing, but over department budget rows with kikbn '0'.
                             Dim bumonYosanRows() As ZaiBumonYosanData.M_ZaiBumonYosanRow = _
-                                CType(ZaiBumonYosan.M_ZaiBumonYosan.Select("KamokuNaibuID = " & KikYuKamokuNaibuID & "AND kikbn = '0'"), ZaiBumonYosanData.M_ZaiBumonYosanRow())
+                                CType(ZaiBumonYosan.M_ZaiBumonYosan.Select("KamokuNaibuID = " & kamokuNaibuID & "AND kikbn = '0'"), ZaiBumonYosanData.M_ZaiBumonYosanRow())
 
                             Dim Yosan1 As Decimal = 0
                             Dim Yosan2 As Decimal = 0
@@ -622,8 +622,8 @@ Public Class ZaiMsYosanJissekiInyoLogic
         ZaiBumonYosanDac = Nothing
         ZaiBumonYosan.M_ZaiBumonYosan.Dispose()
         YosanCalcLogic = Nothing
-        sdzLogic = Nothing
-        sdzYawData.C_ZaiKamokuZandaka.Dispose()
+        zandakaLogic = Nothing
+        zandakaData.C_ZaiKamokuZandaka.Dispose()
 
         Return kamokuYosan
     End Function
@@ -663,8 +663,8 @@ Public Class ZaiMsYosanJissekiInyoLogic
         Dim kanjyoKamoku As New ZaiKanjoKamokuData                            '勘定科目取得
         Dim ZaiFwTsukisuCalcLogic As New ZaiFwTsukisuCalcLogic           '予算期間ロジッククラス
         Dim YosanCalcLogic As New ZaiMsYosanCalcLogic                         '予算計算ロジック
-        Dim sdzLogic As New ZaiFw2ZandakaLogic                   '関数残高ロジッククラス
-        Dim sdzYawData As New CZaiBumonZandakaData               '科目残高データ
+        Dim zandakaLogic As New ZaiFw2ZandakaLogic                   '関数残高ロジッククラス
+        Dim zandakaData As New CZaiBumonZandakaData               '科目残高データ
         Dim kamokuData() As CZaiBumonZandakaData.C_ZaiBumonZandakaRow
         Dim rows() As System.Data.DataRow
         Dim i As Integer
@@ -672,7 +672,7 @@ Public Class ZaiMsYosanJissekiInyoLogic
         Dim retTsukiInfo As CZaiTsukisuData           '期間情報
         Dim ZaiFwTsukisuCalcLogicB As New ZaiFwTsukisuCalcLogic           '予算期間ロジッククラス
         Dim Tsukigaku As Integer
-        Dim KikYuKamokuNaibuID As Integer
+        Dim kamokuNaibuID As Integer
 
         ' GetBumonZandakaInfo takes an array of department IDs. Here the array always holds
         ' the single bumonNaibuID.
@@ -696,14 +696,14 @@ Public Class ZaiMsYosanJissekiInyoLogic
                     Case 1 '前期実績推定値
 
                         '科目残高Read処理
-                        sdzYawData = sdzLogic.GetBumonZandakaInfo(userContext, 2, bumonNaibuArray)
+                        zandakaData = zandakaLogic.GetBumonZandakaInfo(userContext, 2, bumonNaibuArray)
 
                         '繰越金取得
                         For Each KamokuRow As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow In kanjyoKamoku.M_ZaiKanjoKamoku
 
-                            KikYuKamokuNaibuID = KamokuRow.KamokuNaibuID
+                            kamokuNaibuID = KamokuRow.KamokuNaibuID
                             '班分取得(前期:0,当期:1,前期過年度:2)
-                            kamokuData = CType(sdzYawData.C_ZaiBumonZandaka.Select("KamokuNaibuID = '" & KikYuKamokuNaibuID & "'"), CZaiBumonZandakaData.C_ZaiBumonZandakaRow())
+                            kamokuData = CType(zandakaData.C_ZaiBumonZandaka.Select("KamokuNaibuID = '" & kamokuNaibuID & "'"), CZaiBumonZandakaData.C_ZaiBumonZandakaRow())
 
                             ' An account without a balance row for this department is left
                             ' out, and only the first matching row is used.
@@ -747,13 +747,13 @@ Public Class ZaiMsYosanJissekiInyoLogic
                     Case 2 '前期
 
                         '科目残高Read処理(過年度処理)
-                        sdzYawData = sdzLogic.GetBumonZandakaInfo(userContext, 1, bumonNaibuArray)
+                        zandakaData = zandakaLogic.GetBumonZandakaInfo(userContext, 1, bumonNaibuArray)
 
                         For Each KamokuRow As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow In kanjyoKamoku.M_ZaiKanjoKamoku
 
-                            KikYuKamokuNaibuID = KamokuRow.KamokuNaibuID
+                            kamokuNaibuID = KamokuRow.KamokuNaibuID
                             '班分取得(前期:0,当期:1,前期過年度:2)
-                            kamokuData = CType(sdzYawData.C_ZaiBumonZandaka.Select("KamokuNaibuID = '" & KikYuKamokuNaibuID & "'"), CZaiBumonZandakaData.C_ZaiBumonZandakaRow())
+                            kamokuData = CType(zandakaData.C_ZaiBumonZandaka.Select("KamokuNaibuID = '" & kamokuNaibuID & "'"), CZaiBumonZandakaData.C_ZaiBumonZandakaRow())
 
                             ' Same copy as the kiKbn 1 case, from balance data of kind 1.
                             ' Accounts without a balance row are skipped.
@@ -796,25 +796,25 @@ Public Class ZaiMsYosanJissekiInyoLogic
 
                     Case 4 ' 当期実績（見込）
 
-                        Dim sdzzanLogic As New CZaiBumonZandakaData               '科目残高データ
-                        Dim sdzMatuLogic As New CZaiBumonZandakaData               '科目残高データ
+                        Dim zenzanZandakaData As New CZaiBumonZandakaData               '科目残高データ
+                        Dim zentouZandakaData As New CZaiBumonZandakaData               '科目残高データ
 
                         ' Kind 1 balances fill months 1 to Tsukigaku, and kind 2 balances fill
                         ' the rest.
-                        sdzzanLogic = sdzLogic.GetBumonZandakaInfo(userContext, 1, bumonNaibuArray)
+                        zenzanZandakaData = zandakaLogic.GetBumonZandakaInfo(userContext, 1, bumonNaibuArray)
 
                         '当期末(見込み)
-                        sdzMatuLogic = sdzLogic.GetBumonZandakaInfo(userContext, 2, bumonNaibuArray)
+                        zentouZandakaData = zandakaLogic.GetBumonZandakaInfo(userContext, 2, bumonNaibuArray)
 
                         '繰越金取得
                         For Each KamokuRow As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow In kanjyoKamoku.M_ZaiKanjoKamoku
-                            KikYuKamokuNaibuID = KamokuRow.KamokuNaibuID
+                            kamokuNaibuID = KamokuRow.KamokuNaibuID
                             '班分取得(前期:0,当期:1,前期過年度:2)
                             Dim kamokuDataZan() As CZaiBumonZandakaData.C_ZaiBumonZandakaRow
-                            kamokuDataZan = CType(sdzzanLogic.C_ZaiBumonZandaka.Select("KamokuNaibuID = '" & KikYuKamokuNaibuID & "'"), CZaiBumonZandakaData.C_ZaiBumonZandakaRow())
+                            kamokuDataZan = CType(zenzanZandakaData.C_ZaiBumonZandaka.Select("KamokuNaibuID = '" & kamokuNaibuID & "'"), CZaiBumonZandakaData.C_ZaiBumonZandakaRow())
                             '越期末データ
                             Dim kamokuDataTou() As CZaiBumonZandakaData.C_ZaiBumonZandakaRow
-                            kamokuDataTou = CType(sdzMatuLogic.C_ZaiBumonZandaka.Select("KamokuNaibuID = '" & KikYuKamokuNaibuID & "'"), CZaiBumonZandakaData.C_ZaiBumonZandakaRow())
+                            kamokuDataTou = CType(zentouZandakaData.C_ZaiBumonZandaka.Select("KamokuNaibuID = '" & kamokuNaibuID & "'"), CZaiBumonZandakaData.C_ZaiBumonZandakaRow())
 
                             ' A row is added when either source has the account. If one source
                             ' lacks it, that source's months are not assigned here.
@@ -853,33 +853,33 @@ Public Class ZaiMsYosanJissekiInyoLogic
                             End If
                         Next
                         retSelect = 1
-                        sdzzanLogic.C_ZaiBumonZandaka.Dispose()
-                        sdzMatuLogic.C_ZaiBumonZandaka.Dispose()
+                        zenzanZandakaData.C_ZaiBumonZandaka.Dispose()
+                        zentouZandakaData.C_ZaiBumonZandaka.Dispose()
 
                     Case 5 '当期決算見込
 
-                        Dim sdzYawDataKIZAN As New CZaiBumonZandakaData               '科目残高データ
+                        Dim zandakaDataKIZAN As New CZaiBumonZandakaData               '科目残高データ
 
                         '科目残高Read処理(過年度処理)
-                        sdzYawDataKIZAN = sdzLogic.GetBumonZandakaInfo(userContext, 1, bumonNaibuArray)
+                        zandakaDataKIZAN = zandakaLogic.GetBumonZandakaInfo(userContext, 1, bumonNaibuArray)
 
                         '部門予算
                         Dim ZaiBumonYosan As New ZaiMsBumonYosanDac()
-                        Dim yosanKanyoku As New CZaiBumonKamokuYosanData
+                        Dim bumonYosanData As New CZaiBumonKamokuYosanData
                         Dim kamokuYosanData() As CZaiBumonKamokuYosanData.C_ZaiBumonKamokuYosanRow
 
                         ' Department budget for period 1, used for the months after Tsukigaku.
-                        yosanKanyoku = CType(ZaiBumonYosan.SelectInfoMsKamokuYosan(bumonNaibuID, 1, userContext.JimushoID, userContext.Komonsaki.NaibuID), CZaiBumonKamokuYosanData)
+                        bumonYosanData = CType(ZaiBumonYosan.SelectInfoMsKamokuYosan(bumonNaibuID, 1, userContext.JimushoID, userContext.Komonsaki.NaibuID), CZaiBumonKamokuYosanData)
 
                         For Each KamokuRow As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow In kanjyoKamoku.M_ZaiKanjoKamoku
 
-                            KikYuKamokuNaibuID = KamokuRow.KamokuNaibuID
+                            kamokuNaibuID = KamokuRow.KamokuNaibuID
                             '班分取得(前期:0,当期:1,前期過年度:2)
                             Dim kamokuData2() As CZaiBumonZandakaData.C_ZaiBumonZandakaRow
-                            kamokuData2 = CType(sdzYawDataKIZAN.C_ZaiBumonZandaka.Select("KamokuNaibuID = '" & KikYuKamokuNaibuID & "'"), CZaiBumonZandakaData.C_ZaiBumonZandakaRow())
+                            kamokuData2 = CType(zandakaDataKIZAN.C_ZaiBumonZandaka.Select("KamokuNaibuID = '" & kamokuNaibuID & "'"), CZaiBumonZandakaData.C_ZaiBumonZandakaRow())
 
                             '越期末データ
-                            kamokuYosanData = CType(yosanKanyoku.C_ZaiBumonKamokuYosan.Select("KamokuNaibuID = '" & KikYuKamokuNaibuID & "'"), CZaiBumonKamokuYosanData.C_ZaiBumonKamokuYosanRow())
+                            kamokuYosanData = CType(bumonYosanData.C_ZaiBumonKamokuYosan.Select("KamokuNaibuID = '" & kamokuNaibuID & "'"), CZaiBumonKamokuYosanData.C_ZaiBumonKamokuYosanRow())
 
                             ' Only accounts with a kind 1 balance get a row. A budget row on
                             ' its own adds nothing.
@@ -911,9 +911,9 @@ Public Class ZaiMsYosanJissekiInyoLogic
                         Next
                         retSelect = 1
 
-                        sdzYawDataKIZAN.C_ZaiBumonZandaka.Dispose()
+                        zandakaDataKIZAN.C_ZaiBumonZandaka.Dispose()
                         ZaiBumonYosan = Nothing
-                        yosanKanyoku.C_ZaiBumonKamokuYosan.Dispose()
+                        bumonYosanData.C_ZaiBumonKamokuYosan.Dispose()
                 End Select
 
         End Select
@@ -973,8 +973,8 @@ Public Class ZaiMsYosanJissekiInyoLogic
         kanjyoKamoku.M_ZaiKanjoKamoku.Dispose()
         ZaiFwTsukisuCalcLogic = Nothing
         YosanCalcLogic = Nothing
-        sdzLogic = Nothing
-        sdzYawData.C_ZaiBumonZandaka.Dispose()
+        zandakaLogic = Nothing
+        zandakaData.C_ZaiBumonZandaka.Dispose()
         Return kamokuYosan
 
     End Function
