@@ -48,13 +48,13 @@ Public Class ZaiMsYosanOutputCreateLogic
         Dim strFilter2 As String
         Dim strFilter3 As String
         Dim MaxTekiyosu As Integer
-        Dim Tsukikbn As ZaiFwTsukisuCalcLogic
+        Dim tsukisuCalcLogic As ZaiFwTsukisuCalcLogic
         Dim CZaiTsukisuRow As CZaiTsukisuData
         Dim CZaiTsukisuRowArray As DataRow()
         Dim ZaiYosanMeisaiRow As CZaiYosanMeisaiData.C_ZaiYosanMeisaiRow
         Dim ZaiYosanHeader As CZaiYosanHeaderData
         Dim CZaiYosanHeaderDs As CZaiYosanHeaderData.C_ZaiYosanHeaderRow
-        Dim Kikinrendo As Decimal()
+        Dim YosanGakuGokei As Decimal()
         Dim v As Integer
         Dim ZaiLogic As ZaiMsYosanLogic
         Dim ZaiMsHankanKbn As Boolean
@@ -74,8 +74,8 @@ Public Class ZaiMsYosanOutputCreateLogic
 
         '---
         'ヘッダー
-        Tsukikbn = New ZaiFwTsukisuCalcLogic
-        CZaiTsukisuRow = Tsukikbn.GetTsukiInfo(userContext, kiKbn)
+        tsukisuCalcLogic = New ZaiFwTsukisuCalcLogic
+        CZaiTsukisuRow = tsukisuCalcLogic.GetTsukiInfo(userContext, kiKbn)
         '2011/01/07 #377 ---------------------------------------------------------------------- START
         strFilter = "YukoKbn = True AND kiKbn = " & kiKbn
         '2011/01/07 #377 ---------------------------------------------------------------------- END
@@ -155,7 +155,7 @@ Public Class ZaiMsYosanOutputCreateLogic
         ' New Decimal(13) has indexes 0 to 13. Index 0 holds the annual sum, 1 to 12 hold the
         ' month sums, and 13 is never touched. The Array.Clear below resets only 0 to 12 for
         ' each group.
-        Kikinrendo = New Decimal(13) {}
+        YosanGakuGokei = New Decimal(13) {}
 
         ' Rows are removed from V_ZaiChohyoOrderEx inside this loop, but a VB For evaluates
         ' its upper bound only once. The index is therefore adjusted by hand, and the check
@@ -256,7 +256,7 @@ l_Begin:
                 'Row is 1 -2011/08-------------------------------------
             Else
                 '----
-                Array.Clear(Kikinrendo, 0, 13)
+                Array.Clear(YosanGakuGokei, 0, 13)
 
                 For ZaiDataRowCnt As Integer = 0 To filterRow.Length - 1
                     strFilter3 = Nothing
@@ -272,21 +272,21 @@ l_Begin:
                         ZaiOutputSelectRow = allYearKamokuYosan.C_ZaiKamokuYosan.Select(strFilter3)
                         '2011/01/07 #377 ---------------------------------------------------------------------- END
                         If ZaiOutputSelectRow.Length >= 1 Then
-                            ' The group's amounts are summed into Kikinrendo, with "M" rows
+                            ' The group's amounts are summed into YosanGakuGokei, with "M" rows
                             ' subtracted. For example, an account of 120,000 plus an "M"
                             ' account of 30,000 gives 90,000 in that slot.
                             If CType(filterRow(ZaiDataRowCnt), VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow).KamokuTotalSeifuKbn.Equals("M") Then
                                 'Minus sign
-                                Kikinrendo(0) = Kikinrendo(0) + _
+                                YosanGakuGokei(0) = YosanGakuGokei(0) + _
                                     ((NullReplace.NDec(ZaiOutputSelectRow(0).Item("NenYosanGaku"))) * -1)
                                 For t As Integer = 1 To 12 Step 1
-                                    Kikinrendo(t) = Kikinrendo(t) + _
+                                    YosanGakuGokei(t) = YosanGakuGokei(t) + _
                                         ((NullReplace.NDec(ZaiOutputSelectRow(0).Item("YosanGaku" & t.ToString))) * -1)
                                 Next
                             Else
-                                Kikinrendo(0) = Kikinrendo(0) + NullReplace.NDec(ZaiOutputSelectRow(0).Item("NenYosanGaku"))
+                                YosanGakuGokei(0) = YosanGakuGokei(0) + NullReplace.NDec(ZaiOutputSelectRow(0).Item("NenYosanGaku"))
                                 For t As Integer = 1 To 12 Step 1
-                                    Kikinrendo(t) = Kikinrendo(t) + NullReplace.NDec(ZaiOutputSelectRow(0).Item("YosanGaku" & t.ToString))
+                                    YosanGakuGokei(t) = YosanGakuGokei(t) + NullReplace.NDec(ZaiOutputSelectRow(0).Item("YosanGaku" & t.ToString))
                                 Next
                             End If
                         Else
@@ -326,183 +326,183 @@ l_Begin:
                     ' yen, any month present in the header counts, even with a zero sum. The
                     ' annual amount never affects Chk1.
                     If kingakuTanni.Equals(0) Then
-                        zaiYosamMeisaiDrRow.NenYosanGaku = Kikinrendo(0)
+                        zaiYosamMeisaiDrRow.NenYosanGaku = YosanGakuGokei(0)
 
                         If CZaiYosanHeaderDs.IsTsuki1Null Then
                             zaiYosamMeisaiDrRow.YosanGaku1 = 0
                         Else
-                            zaiYosamMeisaiDrRow.YosanGaku1 = Kikinrendo(1)
+                            zaiYosamMeisaiDrRow.YosanGaku1 = YosanGakuGokei(1)
                             Chk1 = False
                         End If
 
                         If CZaiYosanHeaderDs.IsTsuki2Null Then
                             zaiYosamMeisaiDrRow.YosanGaku2 = 0
                         Else
-                            zaiYosamMeisaiDrRow.YosanGaku2 = Kikinrendo(2)
+                            zaiYosamMeisaiDrRow.YosanGaku2 = YosanGakuGokei(2)
                             Chk1 = False
                         End If
 
                         If CZaiYosanHeaderDs.IsTsuki3Null Then
                             zaiYosamMeisaiDrRow.YosanGaku3 = 0
                         Else
-                            zaiYosamMeisaiDrRow.YosanGaku3 = Kikinrendo(3)
+                            zaiYosamMeisaiDrRow.YosanGaku3 = YosanGakuGokei(3)
                             Chk1 = False
                         End If
 
                         If CZaiYosanHeaderDs.IsTsuki4Null Then
                             zaiYosamMeisaiDrRow.YosanGaku4 = 0
                         Else
-                            zaiYosamMeisaiDrRow.YosanGaku4 = Kikinrendo(4)
+                            zaiYosamMeisaiDrRow.YosanGaku4 = YosanGakuGokei(4)
                             Chk1 = False
                         End If
 
                         If CZaiYosanHeaderDs.IsTsuki5Null Then
                             zaiYosamMeisaiDrRow.YosanGaku5 = 0
                         Else
-                            zaiYosamMeisaiDrRow.YosanGaku5 = Kikinrendo(5)
+                            zaiYosamMeisaiDrRow.YosanGaku5 = YosanGakuGokei(5)
                             Chk1 = False
                         End If
 
                         If CZaiYosanHeaderDs.IsTsuki6Null Then
                             zaiYosamMeisaiDrRow.YosanGaku6 = 0
                         Else
-                            zaiYosamMeisaiDrRow.YosanGaku6 = Kikinrendo(6)
+                            zaiYosamMeisaiDrRow.YosanGaku6 = YosanGakuGokei(6)
                             Chk1 = False
                         End If
 
                         If CZaiYosanHeaderDs.IsTsuki7Null Then
                             zaiYosamMeisaiDrRow.YosanGaku7 = 0
                         Else
-                            zaiYosamMeisaiDrRow.YosanGaku7 = Kikinrendo(7)
+                            zaiYosamMeisaiDrRow.YosanGaku7 = YosanGakuGokei(7)
                             Chk1 = False
                         End If
 
                         If CZaiYosanHeaderDs.IsTsuki8Null Then
                             zaiYosamMeisaiDrRow.YosanGaku8 = 0
                         Else
-                            zaiYosamMeisaiDrRow.YosanGaku8 = Kikinrendo(8)
+                            zaiYosamMeisaiDrRow.YosanGaku8 = YosanGakuGokei(8)
                             Chk1 = False
                         End If
 
                         If CZaiYosanHeaderDs.IsTsuki9Null Then
                             zaiYosamMeisaiDrRow.YosanGaku9 = 0
                         Else
-                            zaiYosamMeisaiDrRow.YosanGaku9 = Kikinrendo(9)
+                            zaiYosamMeisaiDrRow.YosanGaku9 = YosanGakuGokei(9)
                             Chk1 = False
                         End If
 
                         If CZaiYosanHeaderDs.IsTsuki10Null Then
                             zaiYosamMeisaiDrRow.YosanGaku10 = 0
                         Else
-                            zaiYosamMeisaiDrRow.YosanGaku10 = Kikinrendo(10)
+                            zaiYosamMeisaiDrRow.YosanGaku10 = YosanGakuGokei(10)
                             Chk1 = False
                         End If
 
                         If CZaiYosanHeaderDs.IsTsuki11Null Then
                             zaiYosamMeisaiDrRow.YosanGaku11 = 0
                         Else
-                            zaiYosamMeisaiDrRow.YosanGaku11 = Kikinrendo(11)
+                            zaiYosamMeisaiDrRow.YosanGaku11 = YosanGakuGokei(11)
                             Chk1 = False
                         End If
 
                         If CZaiYosanHeaderDs.IsTsuki12Null Then
                             zaiYosamMeisaiDrRow.YosanGaku12 = 0
                         Else
-                            zaiYosamMeisaiDrRow.YosanGaku12 = Kikinrendo(12)
+                            zaiYosamMeisaiDrRow.YosanGaku12 = YosanGakuGokei(12)
                             Chk1 = False
                         End If
                     Else 'If 千円
                         ' In thousands, a zero annual sum leaves NenYosanGaku unset instead of
                         ' writing 0. A month counts toward Chk1 only when it is present in the
                         ' header and its sum is not zero.
-                        If Kikinrendo(0).Equals(0) Then
+                        If YosanGakuGokei(0).Equals(0) Then
                         Else
                             ' The sum is divided by 1000 before RoundDown with 0 decimals. For
                             ' example, 1,234,567 yen becomes 1234.567 before rounding.
-                            zaiYosamMeisaiDrRow.NenYosanGaku = Math.RoundDown((Kikinrendo(0) / 1000), 0)
+                            zaiYosamMeisaiDrRow.NenYosanGaku = Math.RoundDown((YosanGakuGokei(0) / 1000), 0)
                         End If
 
-                        If CZaiYosanHeaderDs.IsTsuki1Null OrElse Kikinrendo(1).Equals(0) Then
+                        If CZaiYosanHeaderDs.IsTsuki1Null OrElse YosanGakuGokei(1).Equals(0) Then
                             zaiYosamMeisaiDrRow.YosanGaku1 = 0
                         Else
-                            zaiYosamMeisaiDrRow.YosanGaku1 = Math.RoundDown((Kikinrendo(1) / 1000), 0)
+                            zaiYosamMeisaiDrRow.YosanGaku1 = Math.RoundDown((YosanGakuGokei(1) / 1000), 0)
                             Chk1 = False
                         End If
 
-                        If CZaiYosanHeaderDs.IsTsuki2Null OrElse Kikinrendo(2).Equals(0) Then
+                        If CZaiYosanHeaderDs.IsTsuki2Null OrElse YosanGakuGokei(2).Equals(0) Then
                             zaiYosamMeisaiDrRow.YosanGaku2 = 0
                         Else
-                            zaiYosamMeisaiDrRow.YosanGaku2 = Math.RoundDown((Kikinrendo(2) / 1000), 0)
+                            zaiYosamMeisaiDrRow.YosanGaku2 = Math.RoundDown((YosanGakuGokei(2) / 1000), 0)
                             Chk1 = False
                         End If
 
-                        If CZaiYosanHeaderDs.IsTsuki3Null OrElse Kikinrendo(3).Equals(0) Then
+                        If CZaiYosanHeaderDs.IsTsuki3Null OrElse YosanGakuGokei(3).Equals(0) Then
                             zaiYosamMeisaiDrRow.YosanGaku3 = 0
                         Else
-                            zaiYosamMeisaiDrRow.YosanGaku3 = Math.RoundDown((Kikinrendo(3) / 1000), 0)
+                            zaiYosamMeisaiDrRow.YosanGaku3 = Math.RoundDown((YosanGakuGokei(3) / 1000), 0)
                             Chk1 = False
                         End If
 
-                        If CZaiYosanHeaderDs.IsTsuki4Null OrElse Kikinrendo(4).Equals(0) Then
+                        If CZaiYosanHeaderDs.IsTsuki4Null OrElse YosanGakuGokei(4).Equals(0) Then
                             zaiYosamMeisaiDrRow.YosanGaku4 = 0
                         Else
-                            zaiYosamMeisaiDrRow.YosanGaku4 = Math.RoundDown((Kikinrendo(4) / 1000), 0)
+                            zaiYosamMeisaiDrRow.YosanGaku4 = Math.RoundDown((YosanGakuGokei(4) / 1000), 0)
                             Chk1 = False
                         End If
 
-                        If CZaiYosanHeaderDs.IsTsuki5Null OrElse Kikinrendo(5).Equals(0) Then
+                        If CZaiYosanHeaderDs.IsTsuki5Null OrElse YosanGakuGokei(5).Equals(0) Then
                             zaiYosamMeisaiDrRow.YosanGaku5 = 0
                         Else
-                            zaiYosamMeisaiDrRow.YosanGaku5 = Math.RoundDown((Kikinrendo(5) / 1000), 0)
+                            zaiYosamMeisaiDrRow.YosanGaku5 = Math.RoundDown((YosanGakuGokei(5) / 1000), 0)
                             Chk1 = False
                         End If
 
-                        If CZaiYosanHeaderDs.IsTsuki6Null OrElse Kikinrendo(6).Equals(0) Then
+                        If CZaiYosanHeaderDs.IsTsuki6Null OrElse YosanGakuGokei(6).Equals(0) Then
                             zaiYosamMeisaiDrRow.YosanGaku6 = 0
                         Else
-                            zaiYosamMeisaiDrRow.YosanGaku6 = Math.RoundDown((Kikinrendo(6) / 1000), 0)
+                            zaiYosamMeisaiDrRow.YosanGaku6 = Math.RoundDown((YosanGakuGokei(6) / 1000), 0)
                             Chk1 = False
                         End If
 
-                        If CZaiYosanHeaderDs.IsTsuki7Null OrElse Kikinrendo(7).Equals(0) Then
+                        If CZaiYosanHeaderDs.IsTsuki7Null OrElse YosanGakuGokei(7).Equals(0) Then
                             zaiYosamMeisaiDrRow.YosanGaku7 = 0
                         Else
-                            zaiYosamMeisaiDrRow.YosanGaku7 = Math.RoundDown((Kikinrendo(7) / 1000), 0)
+                            zaiYosamMeisaiDrRow.YosanGaku7 = Math.RoundDown((YosanGakuGokei(7) / 1000), 0)
                             Chk1 = False
                         End If
 
-                        If CZaiYosanHeaderDs.IsTsuki8Null OrElse Kikinrendo(8).Equals(0) Then
+                        If CZaiYosanHeaderDs.IsTsuki8Null OrElse YosanGakuGokei(8).Equals(0) Then
                             zaiYosamMeisaiDrRow.YosanGaku8 = 0
                         Else
-                            zaiYosamMeisaiDrRow.YosanGaku8 = Math.RoundDown((Kikinrendo(8) / 1000), 0)
+                            zaiYosamMeisaiDrRow.YosanGaku8 = Math.RoundDown((YosanGakuGokei(8) / 1000), 0)
                             Chk1 = False
                         End If
 
-                        If CZaiYosanHeaderDs.IsTsuki9Null OrElse Kikinrendo(9).Equals(0) Then
+                        If CZaiYosanHeaderDs.IsTsuki9Null OrElse YosanGakuGokei(9).Equals(0) Then
                             zaiYosamMeisaiDrRow.YosanGaku9 = 0
                         Else
-                            zaiYosamMeisaiDrRow.YosanGaku9 = Math.RoundDown((Kikinrendo(9) / 1000), 0)
+                            zaiYosamMeisaiDrRow.YosanGaku9 = Math.RoundDown((YosanGakuGokei(9) / 1000), 0)
                             Chk1 = False
                         End If
 
-                        If CZaiYosanHeaderDs.IsTsuki10Null OrElse Kikinrendo(10).Equals(0) Then
+                        If CZaiYosanHeaderDs.IsTsuki10Null OrElse YosanGakuGokei(10).Equals(0) Then
                             zaiYosamMeisaiDrRow.YosanGaku10 = 0
                         Else
-                            zaiYosamMeisaiDrRow.YosanGaku10 = Math.RoundDown((Kikinrendo(10) / 1000), 0)
+                            zaiYosamMeisaiDrRow.YosanGaku10 = Math.RoundDown((YosanGakuGokei(10) / 1000), 0)
                             Chk1 = False
                         End If
 
-                        If CZaiYosanHeaderDs.IsTsuki11Null OrElse Kikinrendo(11).Equals(0) Then
+                        If CZaiYosanHeaderDs.IsTsuki11Null OrElse YosanGakuGokei(11).Equals(0) Then
                             zaiYosamMeisaiDrRow.YosanGaku11 = 0
                         Else
-                            zaiYosamMeisaiDrRow.YosanGaku11 = Math.RoundDown((Kikinrendo(11) / 1000), 0)
+                            zaiYosamMeisaiDrRow.YosanGaku11 = Math.RoundDown((YosanGakuGokei(11) / 1000), 0)
                             Chk1 = False
                         End If
 
-                        If CZaiYosanHeaderDs.IsTsuki12Null OrElse Kikinrendo(12).Equals(0) Then
+                        If CZaiYosanHeaderDs.IsTsuki12Null OrElse YosanGakuGokei(12).Equals(0) Then
                             zaiYosamMeisaiDrRow.YosanGaku12 = 0
                         Else
-                            zaiYosamMeisaiDrRow.YosanGaku12 = Math.RoundDown((Kikinrendo(12) / 1000), 0)
+                            zaiYosamMeisaiDrRow.YosanGaku12 = Math.RoundDown((YosanGakuGokei(12) / 1000), 0)
                             Chk1 = False
                         End If
                     End If
