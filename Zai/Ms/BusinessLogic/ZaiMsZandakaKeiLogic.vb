@@ -252,7 +252,7 @@ Public Class ZaiMsZandakaKeiLogic
         End If
         '発生額設定
         Dim wHasseiGaku As Decimal
-        Dim WhihStandardDs As CZaiBumonZandakaData
+        Dim bumonZandakaDs As CZaiBumonZandakaData
         wHasseiGaku = ZandakaNow - ZandakaBefore
         row.Item("HasseiGaku" & tsukisu) = wHasseiGaku
         ' Each movement column takes the difference of its own balances. For example,
@@ -260,10 +260,10 @@ Public Class ZaiMsZandakaKeiLogic
         row.Item(String.Format("HasseiGaku{0}KessanNashi", tsukisu)) = NDec(row.Item(String.Format("Zandaka{0}KessanNashi", tsukisu))) - If(tsukisu.Equals(Tsuki1), 0D, NDec(row.Item(String.Format("Zandaka{0}KessanNashi", tsukisu - 1))))
 
         '念のため計算処理を呼ぶ（手入力と同じ処理）
-        WhihStandardDs = BumonHasseiToZandakaCalc(userContext, bumonZandaka, bumonNaibuID, kamokuNaibuID, tsukisu, Me.InputStyleRengetsu)
+        bumonZandakaDs = BumonHasseiToZandakaCalc(userContext, bumonZandaka, bumonNaibuID, kamokuNaibuID, tsukisu, Me.InputStyleRengetsu)
         ' BumonHasseiToZandakaCalc returns the same dataset it was given, so bumonZandaka has
         ' been updated in place.
-        Return WhihStandardDs
+        Return bumonZandakaDs
 
     End Function
 
@@ -284,7 +284,7 @@ Public Class ZaiMsZandakaKeiLogic
         ' mismatch found, or Nothing when all groups agree.
         Dim errorData As New ZaiMsZandakaKamokuSagakuCheckErrorData
 
-        Dim isZaiKamokuZandakaRowSmin As Boolean
+        Dim existsHojoRow As Boolean
         Dim sortSb As New System.Text.StringBuilder
         sortSb.Append("KamokuNaibuID ASC, HojoNaibuID ASC")
         ' The sort keeps all rows of one KamokuNaibuID together. Within a group, the main row
@@ -330,10 +330,10 @@ Public Class ZaiMsZandakaKeiLogic
 
                     ' This is set only once a sub-account row has been seen. Main accounts
                     ' without sub-accounts are never compared.
-                    isZaiKamokuZandakaRowSmin = True
+                    existsHojoRow = True
                 Else
                     '前の主勘定の残高と補助残高合計の比較
-                    If isZaiKamokuZandakaRowSmin AndAlso temporaryKanjoZandaka <> temporaryHojoZandakaSum Then
+                    If existsHojoRow AndAlso temporaryKanjoZandaka <> temporaryHojoZandakaSum Then
                         errorData.ErrorKamokuNaibuID = temporaryKamokuNaibuID
                         ' Row j - 1 is the last row of the group just closed, so the code and
                         ' name belong to the failing account.
@@ -352,7 +352,7 @@ Public Class ZaiMsZandakaKeiLogic
                     ' balance the sub-accounts are compared against.
                     If zaiKamokuZandakaRows(j).Item("HojoNaibuID") Is System.DBNull.Value Then
                         temporaryKanjoZandaka = NDec(zaiKamokuZandakaRows(j).Item(targetZandaka))
-                        isZaiKamokuZandakaRowSmin = False
+                        existsHojoRow = False
                     Else
                         Throw New Pap05Exception("科目残高テーブルの主勘定残高、補助残高の構成でエラーが発生しました。")
                     End If
@@ -366,7 +366,7 @@ Public Class ZaiMsZandakaKeiLogic
 
             ' The last group has no following row to close it, so it is compared here once the
             ' rows run out.
-            If isZaiKamokuZandakaRowSmin AndAlso temporaryKanjoZandaka <> temporaryHojoZandakaSum Then
+            If existsHojoRow AndAlso temporaryKanjoZandaka <> temporaryHojoZandakaSum Then
                 errorData.ErrorKamokuNaibuID = temporaryKamokuNaibuID
                 errorData.ErrorKamokuCode = NInt(zaiKamokuZandakaRows(zaiKamokuZandakaRows.Length - 1).Item("KamokuCode"))
                 errorData.ErrorHyojiName = NStr(zaiKamokuZandakaRows(zaiKamokuZandakaRows.Length - 1).Item("KamokuHyojiName"))
