@@ -46,8 +46,8 @@ Public Class ZaiMsZandakaTangetsuOutputCreateLogic
         Dim junShisanRenban As Integer                    '純資産計
         Dim kingakuF As Decimal
         Dim kingakuE As Decimal
-        Dim sotogawaShisanRenban As Integer
-        Dim junKiDokuJigyouZei As Integer                   ' 当期純損益
+        Dim fusaiJunShisanRenban As Integer
+        Dim tokiJunsonekiRenban As Integer                   ' 当期純損益
         Dim shotokuKingakuRenban As Integer
         Dim shotokuKingakuRenban1 As Integer
         Dim chk As Boolean
@@ -160,9 +160,9 @@ Public Class ZaiMsZandakaTangetsuOutputCreateLogic
         junUriageRenban = -1
         etcRiekiJoyokinRenban = -1
         riekiJoyokinRenban = -1
-        sotogawaShisanRenban = -1
+        fusaiJunShisanRenban = -1
         junShisanRenban = -1
-        junKiDokuJigyouZei = -1
+        tokiJunsonekiRenban = -1
         shotokuKingakuRenban = -1
         shotokuKingakuRenban1 = -1
         Dim ZaiFwKanjoKamoku As ZaiKanjoKamokuData
@@ -221,13 +221,13 @@ Public Class ZaiMsZandakaTangetsuOutputCreateLogic
         ' 負債及び純資産の要素識別ID
         ZaiFwGokeiKamokuData = ZaiFwGokeiKamokuLogic.GetGokeiKamokuDataByYosoShikibetsuID(userContext, "Fusaijunsisan")
         If (ZaiFwGokeiKamokuData IsNot Nothing AndAlso ZaiFwGokeiKamokuData.M_ZaiGokeiKamoku.Count <> 0) Then
-            sotogawaShisanRenban = ZaiFwGokeiKamokuData.M_ZaiGokeiKamoku(0).GokeiNaibuID
+            fusaiJunShisanRenban = ZaiFwGokeiKamokuData.M_ZaiGokeiKamoku(0).GokeiNaibuID
         End If
 
         ' 当期純損益の場合
         ZaiFwGokeiKamokuData = ZaiFwGokeiKamokuLogic.GetGokeiKamokuDataByYosoShikibetsuID(userContext, "TokiJunsoneki")
         If (ZaiFwGokeiKamokuData IsNot Nothing AndAlso ZaiFwGokeiKamokuData.M_ZaiGokeiKamoku.Count <> 0) Then
-            junKiDokuJigyouZei = ZaiFwGokeiKamokuData.M_ZaiGokeiKamoku(0).GokeiNaibuID
+            tokiJunsonekiRenban = ZaiFwGokeiKamokuData.M_ZaiGokeiKamoku(0).GokeiNaibuID
         End If
 
 
@@ -245,8 +245,8 @@ Public Class ZaiMsZandakaTangetsuOutputCreateLogic
             End If
         End If
 
-        Dim kishutoZandakaTotal As Decimal = 0
-        Dim gokeiTogesuZandaka As Decimal = 0
+        Dim shisanZandakaTotal As Decimal = 0
+        Dim junUriageZandakaTotal As Decimal = 0
         Dim zandakaTangetsuMeisaiDs As New CZaiZandakaTangetsuMeisaiData
         Dim gokeiKamokuZandakaRow() As CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow
         Dim kanjoKamokuZandakaRow() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
@@ -259,7 +259,7 @@ Public Class ZaiMsZandakaTangetsuOutputCreateLogic
         Dim hasseiZengetsuZandakaTotal As Decimal
         Dim hasseiTogetsuZandakaTotal As Decimal
         Dim renban As Integer
-        Dim ggg As Integer
+        Dim rowIndex As Integer
         Dim chkFlg As Boolean
         Dim hojoChk As Boolean
         ' Previous-month column suffix; for tsukisu 5 this is "4". It is read only when
@@ -274,11 +274,11 @@ Public Class ZaiMsZandakaTangetsuOutputCreateLogic
             gokeiKamokuZandakaRow = DirectCast(gokeiKamokuZandakaDs.C_ZaiGokeiKamokuZandaka.Select(String.Format("GokeiNaibuID = {0}", shisanRenban)), CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow())
             If gokeiKamokuZandakaRow.Length <> 0 Then
                 If tsukisu = 0 Then
-                    kishutoZandakaTotal = gokeiKamokuZandakaRow(0).KishuZandaka
+                    shisanZandakaTotal = gokeiKamokuZandakaRow(0).KishuZandaka
                 Else
                     ' Month columns are looked up by name, for example Zandaka13 for tsukisu
                     ' 13. The balance tables must have a column for every tsukisu passed in.
-                    kishutoZandakaTotal = NullReplace.NDec(gokeiKamokuZandakaRow(0).Item("Zandaka" & tsukisu.ToString))
+                    shisanZandakaTotal = NullReplace.NDec(gokeiKamokuZandakaRow(0).Item("Zandaka" & tsukisu.ToString))
                 End If
                 ZaiVChohyoOrderExWk = DirectCast(ZaiVChohyoOrderExDs.V_ZaiChohyoOrderEx.Select(String.Format("InyoKamokuNaibuID = {0}", shisanRenban)), VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow())
                 If ZaiVChohyoOrderExWk.Length <> 0 Then
@@ -286,22 +286,22 @@ Public Class ZaiMsZandakaTangetsuOutputCreateLogic
                     ' The total's own SeifuKbn is applied so its sign matches the report lines
                     ' it divides.
                     If seifuKbn.Equals("M") Then
-                        kishutoZandakaTotal = kishutoZandakaTotal * decimal.MinusOne
+                        shisanZandakaTotal = shisanZandakaTotal * decimal.MinusOne
                     End If
                 End If
             End If
             gokeiKamokuZandakaRow = DirectCast(gokeiKamokuZandakaDs.C_ZaiGokeiKamokuZandaka.Select(String.Format("GokeiNaibuID = {0}", junUriageRenban)), CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow())
             If gokeiKamokuZandakaRow.Length <> 0 Then
                 If tsukisu = 0 Then
-                    gokeiTogesuZandaka = gokeiKamokuZandakaRow(0).KishuZandaka
+                    junUriageZandakaTotal = gokeiKamokuZandakaRow(0).KishuZandaka
                 Else
-                    gokeiTogesuZandaka = NullReplace.NDec(gokeiKamokuZandakaRow(0).Item("Zandaka" & tsukisu.ToString))
+                    junUriageZandakaTotal = NullReplace.NDec(gokeiKamokuZandakaRow(0).Item("Zandaka" & tsukisu.ToString))
                 End If
                 ZaiVChohyoOrderExWk = DirectCast(ZaiVChohyoOrderExDs.V_ZaiChohyoOrderEx.Select(String.Format("InyoKamokuNaibuID = {0}", junUriageRenban)), VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow())
                 If ZaiVChohyoOrderExWk.Length <> 0 Then
                     seifuKbn = ZaiVChohyoOrderExWk(0).SeifuKbn
                     If seifuKbn.Equals("M") Then
-                        gokeiTogesuZandaka = gokeiTogesuZandaka * decimal.MinusOne
+                        junUriageZandakaTotal = junUriageZandakaTotal * decimal.MinusOne
                     End If
                 End If
             End If
@@ -317,7 +317,7 @@ Public Class ZaiMsZandakaTangetsuOutputCreateLogic
                 ZaiVChohyoOrderExWk = DirectCast(ZaiVChohyoOrderExDs.V_ZaiChohyoOrderEx.Select(String.Format("HyoKbn = {0} AND ((GyoKbn = '0' AND KamokuShiyoKbn = 1) OR (GyoKbn = '2' AND GokeiShiyoKbn=1))", renban), "HyoKbn,GyoRenban"), VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow())
             End If
 
-            For ggg = 0 To ZaiVChohyoOrderExWk.Length - 1
+            For rowIndex = 0 To ZaiVChohyoOrderExWk.Length - 1
                 zandakaTangetsuMeisaiDr = Nothing
                 kanjoKamokuZandakaRow = Nothing
                 gokeiKamokuZandakaRow = Nothing
@@ -331,9 +331,9 @@ Public Class ZaiMsZandakaTangetsuOutputCreateLogic
                 If renban = 3 Then
                     ' All order rows sharing this GyoRenban are fetched together. A single row
                     ' is one line; several rows are accounts merged into one report line.
-                    ZaiVChohyoOrderExWk2 = DirectCast(ZaiVChohyoOrderExDs.V_ZaiChohyoOrderEx.Select(String.Format("(HyoKbn = {0} OR HyoKbn = {1}) AND GyoRenban = {2} AND ((GyoKbn = '0' AND KamokuShiyoKbn = '1') OR (GyoKbn = '2' AND GokeiShiyoKbn = '1'))", renban, renban + 1, ZaiVChohyoOrderExWk(ggg).GyoRenban), "GyoRenban,KamokuCodeChar,GokeiCodeChar"), VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow())
+                    ZaiVChohyoOrderExWk2 = DirectCast(ZaiVChohyoOrderExDs.V_ZaiChohyoOrderEx.Select(String.Format("(HyoKbn = {0} OR HyoKbn = {1}) AND GyoRenban = {2} AND ((GyoKbn = '0' AND KamokuShiyoKbn = '1') OR (GyoKbn = '2' AND GokeiShiyoKbn = '1'))", renban, renban + 1, ZaiVChohyoOrderExWk(rowIndex).GyoRenban), "GyoRenban,KamokuCodeChar,GokeiCodeChar"), VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow())
                 Else
-                    ZaiVChohyoOrderExWk2 = DirectCast(ZaiVChohyoOrderExDs.V_ZaiChohyoOrderEx.Select(String.Format("HyoKbn = {0} AND GyoRenban = {1} AND ((GyoKbn = '0' AND KamokuShiyoKbn = '1') OR (GyoKbn = '2' AND GokeiShiyoKbn = '1'))", renban, ZaiVChohyoOrderExWk(ggg).GyoRenban), "HyoKbn,GyoRenban,kamokuCodeChar,GokeiCodeChar"), VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow())
+                    ZaiVChohyoOrderExWk2 = DirectCast(ZaiVChohyoOrderExDs.V_ZaiChohyoOrderEx.Select(String.Format("HyoKbn = {0} AND GyoRenban = {1} AND ((GyoKbn = '0' AND KamokuShiyoKbn = '1') OR (GyoKbn = '2' AND GokeiShiyoKbn = '1'))", renban, ZaiVChohyoOrderExWk(rowIndex).GyoRenban), "HyoKbn,GyoRenban,kamokuCodeChar,GokeiCodeChar"), VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow())
                 End If
 
                 chk = False
@@ -745,7 +745,7 @@ Public Class ZaiMsZandakaTangetsuOutputCreateLogic
                         ' to each other because the outer list is sorted by GyoRenban. Without
                         ' this step the merged line would be emitted once per account, since
                         ' each later row selects the same group again.
-                        ggg = ggg + ZaiVChohyoOrderExWk2.Length - 1
+                        rowIndex = rowIndex + ZaiVChohyoOrderExWk2.Length - 1
                     End If
                 End If
 
@@ -863,15 +863,15 @@ Public Class ZaiMsZandakaTangetsuOutputCreateLogic
                         ' two decimals: 12345 against 98765 gives 12.4993..., stored as 12.49.
                         ' A zero denominator, including a total whose line was not found,
                         ' gives 0.
-                        If decimal.Compare(kishutoZandakaTotal, decimal.Zero) <> 0 Then
-                            tmpZandakaTangetsuMeisaiDr.Koseihi = RoundDown(hasseiTogetsuZandakaTotal / kishutoZandakaTotal * 100, 2)
+                        If decimal.Compare(shisanZandakaTotal, decimal.Zero) <> 0 Then
+                            tmpZandakaTangetsuMeisaiDr.Koseihi = RoundDown(hasseiTogetsuZandakaTotal / shisanZandakaTotal * 100, 2)
 
                         Else
                             tmpZandakaTangetsuMeisaiDr.Koseihi = 0
                         End If
                     Else
-                        If decimal.Compare(gokeiTogesuZandaka, decimal.Zero) <> 0 Then
-                            tmpZandakaTangetsuMeisaiDr.Koseihi = RoundDown(hasseiTogetsuZandakaTotal / gokeiTogesuZandaka * 100, 2)
+                        If decimal.Compare(junUriageZandakaTotal, decimal.Zero) <> 0 Then
+                            tmpZandakaTangetsuMeisaiDr.Koseihi = RoundDown(hasseiTogetsuZandakaTotal / junUriageZandakaTotal * 100, 2)
                         Else
                             tmpZandakaTangetsuMeisaiDr.Koseihi = 0
                         End If
@@ -882,12 +882,12 @@ Public Class ZaiMsZandakaTangetsuOutputCreateLogic
                     kingakuF = 0
                     kingakuE = 0
                     ' 当期純損益、所得金額の発生額を取得
-                    If NullReplace.NInt(junKiDokuJigyouZei) <> -1 Then
+                    If NullReplace.NInt(tokiJunsonekiRenban) <> -1 Then
                         ' kingakuF and kingakuE stay 0 for opening output (tsukisu 0), or when
                         ' the net profit line has no ID or no balance row. In those cases the
                         ' correction below has nothing to move.
                         Dim riekiJoyokbinKamokuRow() As CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow
-                        riekiJoyokbinKamokuRow = DirectCast(gokeiKamokuZandakaDs.C_ZaiGokeiKamokuZandaka.Select(String.Format("GokeiNaibuID = {0}", junKiDokuJigyouZei)), CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow())
+                        riekiJoyokbinKamokuRow = DirectCast(gokeiKamokuZandakaDs.C_ZaiGokeiKamokuZandaka.Select(String.Format("GokeiNaibuID = {0}", tokiJunsonekiRenban)), CZaiGokeiKamokuZandakaData.C_ZaiGokeiKamokuZandakaRow())
                         If riekiJoyokbinKamokuRow.Length > 0 AndAlso tsukisu > 0 Then
                             kingakuF = NullReplace.NDec(riekiJoyokbinKamokuRow(0).Item("KarikataHasseiGaku" & tsukisu.ToString))
                             kingakuE = NullReplace.NDec(riekiJoyokbinKamokuRow(0).Item("KashikataHasseiGaku" & tsukisu.ToString))
@@ -914,7 +914,7 @@ Public Class ZaiMsZandakaTangetsuOutputCreateLogic
                         OrElse zandakaTangetsuMeisaiDr.InyoKamokuNaibuID = etcRiekiJoyokinRenban _
                         OrElse zandakaTangetsuMeisaiDr.InyoKamokuNaibuID = riekiJoyokinRenban _
                         OrElse zandakaTangetsuMeisaiDr.InyoKamokuNaibuID = junShisanRenban _
-                        OrElse zandakaTangetsuMeisaiDr.InyoKamokuNaibuID = sotogawaShisanRenban _
+                        OrElse zandakaTangetsuMeisaiDr.InyoKamokuNaibuID = fusaiJunShisanRenban _
                         OrElse zandakaTangetsuMeisaiDr.InyoKamokuNaibuID = shotokuKingakuRenban Then
 
                         ' For the equity and income lines listed above, the month's debit and
