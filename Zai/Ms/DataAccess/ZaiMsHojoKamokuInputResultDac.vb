@@ -156,8 +156,8 @@ Public Class ZaiMsHojoKamokuInputResultDac
                     ' If that pair already has a balance, the whole balance table is skipped,
                     ' not just that row.
                     If hojoZandakaDac.SelectInfoFw2ChkHojo(userContext.JimushoID, userContext.Komonsaki.NaibuID, kamokuNaibuID, hojoNaibuID, Nothing, Nothing, 0) = 0 Then
-                        Dim dms As New ZaiHojoZandakaDac
-                        dms.InsertInfo(resultData.ZaiHojoZandakaData, con, trans, userContext.SubSystemVersion, userContext.User.UserID)
+                        Dim zandakaDac As New ZaiHojoZandakaDac
+                        zandakaDac.InsertInfo(resultData.ZaiHojoZandakaData, con, trans, userContext.SubSystemVersion, userContext.User.UserID)
                     End If
                 End If
 
@@ -247,13 +247,13 @@ Public Class ZaiMsHojoKamokuInputResultDac
         kanjoKamoku.Relations.Add("Relation_KanjoKamoku", kanjoKamoku.M_ZaiKanjoKamoku.Columns("KamokuNaibuID"), tempKanjoKamokuBefore.Columns("KamokuNaibuID"), False)
 
         '勘定科目が存在しない場合、空のテーブルが作成できないため　20140916
-        Dim les As New List(Of Integer)
+        Dim kamokuNaibuIDList As New List(Of Integer)
         For Each row As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow In kanjoKamoku.M_ZaiKanjoKamoku.Rows
             Dim rows() As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow = CType(row.GetChildRows("Relation_KanjoKamoku"), ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow())
             ' An account with no earlier row is new. It gets no usage history and is kept out
-            ' of les.
+            ' of kamokuNaibuIDList.
             If rows.Length = 0 Then Continue For
-            les.Add(row.KamokuNaibuID)
+            kamokuNaibuIDList.Add(row.KamokuNaibuID)
             '使用状況変更履歴
             If Not row.HojoShiyoKbn = rows(0).HojoShiyoKbn Then
                 Dim rowH As ZaiHistoryMasterData.M_ZaiHistoryMasterRow = zaiHistoryMaster.M_ZaiHistoryMaster.NewM_ZaiHistoryMasterRow()
@@ -279,10 +279,10 @@ Public Class ZaiMsHojoKamokuInputResultDac
         Dim tempHojoKamokuBefore As ZaiHojoKamokuData.M_ZaiHojoKamokuDataTable = CType(New ZaiHojoKamokuData().M_ZaiHojoKamoku.Copy, ZaiHojoKamokuData.M_ZaiHojoKamokuDataTable)
         ' Only sub-accounts of accounts present both before and after are compared. Earlier
         ' sub-accounts of a removed account get no deletion history.
-        If les.Count <> 0 Then
-            ' For example, les = {5, 12} gives the filter "KamokuNaibuID in (5,12)". The Count
+        If kamokuNaibuIDList.Count <> 0 Then
+            ' For example, kamokuNaibuIDList = {5, 12} gives the filter "KamokuNaibuID in (5,12)". The Count
             ' check avoids the invalid filter "in ()".
-            Dim rows() As DataRow = beforeHojoKamoku.M_ZaiHojoKamoku.Select(String.Format("KamokuNaibuID in ({0})", String.Join(",", les.ConvertAll(Of String)(Function(x) x.ToString()).ToArray())))
+            Dim rows() As DataRow = beforeHojoKamoku.M_ZaiHojoKamoku.Select(String.Format("KamokuNaibuID in ({0})", String.Join(",", kamokuNaibuIDList.ConvertAll(Of String)(Function(x) x.ToString()).ToArray())))
             For Each r As DataRow In rows
                 tempHojoKamokuBefore.ImportRow(r)
             Next
