@@ -240,13 +240,13 @@ Public Class ZaiMsShiwakeJishoOutputEdit
     End Sub
 
     Private Sub GroupFooter1_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupFooter1.Format
-        Dim khn As CZaiMsShiwakeJishoOutputGokeiData.C_ZaiMsShiwakeJishoOutputGokeiRow()
+        Dim gokeiRows As CZaiMsShiwakeJishoOutputGokeiData.C_ZaiMsShiwakeJishoOutputGokeiRow()
         ' Looks up the total for the group's code. GokeiDs must hold a row for every printed
-        ' code, because khn(0) is read without checking the length.
-        khn = CType(customInfo.GokeiDs.C_ZaiMsShiwakeJishoOutputGokei.Select(String.Format("JishoCode = '{0}'", customInfo.MeisaiDs.V_ZaiShiwakeJishoMeisai(meisaiCount - 1).JishoCode)), CZaiMsShiwakeJishoOutputGokeiData.C_ZaiMsShiwakeJishoOutputGokeiRow())
+        ' code, because gokeiRows(0) is read without checking the length.
+        gokeiRows = CType(customInfo.GokeiDs.C_ZaiMsShiwakeJishoOutputGokei.Select(String.Format("JishoCode = '{0}'", customInfo.MeisaiDs.V_ZaiShiwakeJishoMeisai(meisaiCount - 1).JishoCode)), CZaiMsShiwakeJishoOutputGokeiData.C_ZaiMsShiwakeJishoOutputGokeiRow())
 
         Gokei.OutputFormat = GetOutputFormat("#,##0")
-        Gokei.Value = khn(0).GokeiKingaku
+        Gokei.Value = gokeiRows(0).GokeiKingaku
     End Sub
 
     Private Sub ZaiMsShiwakeJishoOutputEdit_ReportEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportEnd
