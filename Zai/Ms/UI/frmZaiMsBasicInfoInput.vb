@@ -360,14 +360,14 @@ Public Class frmZaiMsBasicInfoInput
                     End If
 
                     '免税計算・消費税計算区分
-                    Dim jugekescriteria As Boolean = IsNeedShohizeiCalc(originalKomonsakiInfoData.M_CmmKomonsakiInfo.Item(0).KazeiKbn, _
+                    Dim isNeedShohizeiCalcOriginal As Boolean = IsNeedShohizeiCalc(originalKomonsakiInfoData.M_CmmKomonsakiInfo.Item(0).KazeiKbn, _
                                                                            originalBasicInfoData.M_ZaiBasicInfo(0).MenzeiShohizeiCalcKbn)
-                    Dim jugekescriteria2 As Boolean = IsNeedShohizeiCalc(ResultData.CmmKomonsakiInfoData.M_CmmKomonsakiInfo.Item(0).KazeiKbn, _
+                    Dim isNeedShohizeiCalcResult As Boolean = IsNeedShohizeiCalc(ResultData.CmmKomonsakiInfoData.M_CmmKomonsakiInfo.Item(0).KazeiKbn, _
                                                                             ResultData.ZaiBasicInfoData.M_ZaiBasicInfo(0).MenzeiShohizeiCalcKbn)
                     ' Confirmation is needed only when tax calculation goes from off (False) to
                     ' on. Switching it off goes straight on to the save.
-                    If jugekescriteria <> jugekescriteria2 Then
-                        If jugekescriteria = False Then
+                    If isNeedShohizeiCalcOriginal <> isNeedShohizeiCalcResult Then
+                        If isNeedShohizeiCalcOriginal = False Then
                             ' Months are filtered to KiKbn = KikbnToki with journal input and
                             ' sorted by Tsukisu. The first and last rows bound the confirmed-month
                             ' scan. With no matching row, index 0 throws, the handler at 552 shows
@@ -432,28 +432,28 @@ Public Class frmZaiMsBasicInfoInput
 
 
                     ' 免税計算・消費税計算区分が「計算する」option(1 or 2)に変更された場合
-                    Dim jugekesc As Integer
+                    Dim judgeKomonsaki As Integer
                     ' The value is 1 only for tax category "0" with exempt calculation False. For
                     ' example, "0" with False gives 1, which becomes True after CBool. The before
                     ' and after values are compared at 512.
                     If originalKomonsakiInfoData.M_CmmKomonsakiInfo.Item(0).KazeiKbn.Equals("0") _
                         AndAlso originalBasicInfoData.M_ZaiBasicInfo(0).MenzeiShohizeiCalcKbn.Equals(False) Then
-                        jugekesc = 1
+                        judgeKomonsaki = 1
                     Else
-                        jugekesc = 0
+                        judgeKomonsaki = 0
                     End If
                     Dim preJudgeShohizeiCalcKbn_Komonsaki As Boolean
-                    preJudgeShohizeiCalcKbn_Komonsaki = CBool(jugekesc)
+                    preJudgeShohizeiCalcKbn_Komonsaki = CBool(judgeKomonsaki)
 
-                    Dim jugeksc As Integer
+                    Dim judgeSetKomonsaki As Integer
                     If ResultData.CmmKomonsakiInfoData.M_CmmKomonsakiInfo.Item(0).KazeiKbn.Equals("0") _
                         AndAlso ResultData.ZaiBasicInfoData.M_ZaiBasicInfo(0).MenzeiShohizeiCalcKbn.Equals(False) Then
-                        jugeksc = 1
+                        judgeSetKomonsaki = 1
                     Else
-                        jugeksc = 0
+                        judgeSetKomonsaki = 0
                     End If
                     Dim preJudgeShohizeiCalcKbn_SetKomonsaki As Boolean
-                    preJudgeShohizeiCalcKbn_SetKomonsaki = CBool(jugeksc)
+                    preJudgeShohizeiCalcKbn_SetKomonsaki = CBool(judgeSetKomonsaki)
 
                     ' When either side has no early-application row, both flags stay False. They
                     ' then compare equal and cannot trigger the update.
