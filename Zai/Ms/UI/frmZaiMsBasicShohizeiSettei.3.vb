@@ -322,16 +322,16 @@ Partial Public Class frmZaiMsBasicShohizeiSettei : Inherits TreePageBase2
 
     Private Sub chkJigyoKubunCheckedChanged(sender As Object, e As EventArgs) Handles chkJigyoKbn1.CheckedChanged, chkJigyoKbn2.CheckedChanged, chkJigyoKbn3.CheckedChanged, chkJigyoKbn4.CheckedChanged, chkJigyoKbn5.CheckedChanged, chkJigyoKbn6.CheckedChanged
         Try
-            ' Unchecking albcEdit below raises CheckedChanged again, and this flag stops that
+            ' Unchecking chkJigyoKbn below raises CheckedChanged again, and this flag stops that
             ' nested call from running the check a second time.
             If isExecuting Then
                 Return
             End If
             isExecuting = True
-            Dim albcEdit As JalnorexCheckEditor = CType(sender, JalnorexCheckEditor)
+            Dim chkJigyoKbn As JalnorexCheckEditor = CType(sender, JalnorexCheckEditor)
             ' Only a box being turned on is reverted; unchecking never triggers the check.
-            If albcEdit.Checked AndAlso GpbJigyoNameInputCheck() Then
-                albcEdit.Checked = False
+            If chkJigyoKbn.Checked AndAlso GpbJigyoNameInputCheck() Then
+                chkJigyoKbn.Checked = False
             End If
             Return
         Catch ex As System.Exception
