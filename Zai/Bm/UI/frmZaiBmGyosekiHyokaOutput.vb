@@ -773,11 +773,11 @@ Public Class frmZaiBmGyosekiHyokaOutput
             If optKingakuType0.Checked Then
                 ' 「表示金額」が「実績」の場合は配賦計算を実行
                 ShowProgress(HaifugakuTitle, HaifugakuMessage)
-                Dim ZaiFw2KojitsuKeisanTetudukiLogicService As ZaiFw2SetBumonHaifugakuLogicGW = New ZaiFw2SetBumonHaifugakuLogicGW()
+                Dim setBumonHaifugakuLogicGW As ZaiFw2SetBumonHaifugakuLogicGW = New ZaiFw2SetBumonHaifugakuLogicGW()
                 ' The month passed here is the raw value of the To month editor, not its
                 ' GetTsukisu count. The closing-entry flag goes as the string "1" or "0" taken
                 ' from inputData.KessanShiwake.
-                ZaiFw2KojitsuKeisanTetudukiLogicService.SetBumonHaifugaku(MyBase.UserContext, inputData.KiKbn, _
+                setBumonHaifugakuLogicGW.SetBumonHaifugaku(MyBase.UserContext, inputData.KiKbn, _
                                                                         CInt(uclToOutputMonth.Value), _
                                                                         inputData.KessanShiwake.ToString())
                 ' The allocation progress box is closed here so it does not stay open under
@@ -888,8 +888,8 @@ Public Class frmZaiBmGyosekiHyokaOutput
     ''' </summary>
     ''' <remarks></remarks>
     ''' -----------------------------------------------------------------------------
-    Private Sub uclBaseFunction_SF7KeyDown() Handles uclFunction.SF3KeyDown
-        ' This handles SF3 despite its name and pages the guide backward.
+    Private Sub uclBaseFunction_SF3KeyDown() Handles uclFunction.SF3KeyDown
+        ' This handles SF3 and pages the guide backward.
         Try
             If Not MyBase.uclFunction.SF3Enabled Then
                 Exit Sub

@@ -597,7 +597,7 @@ Public Class frmZaiBmHaifugakuOutput
     ''' SF3:案内後退
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub uclBaseFunction_SF7KeyDown() Handles uclFunction.SF3KeyDown
+    Private Sub uclBaseFunction_SF3KeyDown() Handles uclFunction.SF3KeyDown
         Try
             If Not MyBase.uclFunction.SF3Enabled Then
                 Exit Sub

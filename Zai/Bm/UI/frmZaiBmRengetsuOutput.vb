@@ -703,10 +703,10 @@ Public Class frmZaiBmRengetsuOutput
     End Sub
 
     '---------------------------------------------------------------------------------
-    '　Name        : uclBaseFunction_SF7KeyDown
+    '　Name        : uclBaseFunction_SF3KeyDown
     '　Description : SF3:案内後退キー押下
     '--------------------------------------------------------------------------------
-    Private Sub uclBaseFunction_SF7KeyDown() Handles uclFunction.SF3KeyDown
+    Private Sub uclBaseFunction_SF3KeyDown() Handles uclFunction.SF3KeyDown
 
         Try
             'SF3ボタンが使用可能か判定

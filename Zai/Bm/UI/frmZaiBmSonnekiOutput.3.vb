@@ -310,7 +310,7 @@ Partial Public Class frmZaiBmSonnekiOutput
     ''' <remarks>
     ''' SF3:案内後退実行処理
     ''' </remarks>
-    Private Sub uclBaseFunction_SF7KeyDown() Handles uclFunction.SF3KeyDown
+    Private Sub uclBaseFunction_SF3KeyDown() Handles uclFunction.SF3KeyDown
         '案内後退
         Try
             If Not uclFunction.SF3Enabled Then

@@ -742,7 +742,7 @@ Public Class frmZaiBmYosanKanriOutput
 #Region "【機能】SF3:案内後退"
     ''' <summary>SF3キー押下時のイベントです。</summary>
     ''' <remarks>カーソルがあるコントロールが日付指定コントロールの場合、案内ダイアログ表示します</remarks>
-    Private Sub uclBaseFunction_SF7KeyDown() Handles uclFunction.SF3KeyDown
+    Private Sub uclBaseFunction_SF3KeyDown() Handles uclFunction.SF3KeyDown
         Try
 
             'Fキーが押下可能ではない場合は、処理を行わない

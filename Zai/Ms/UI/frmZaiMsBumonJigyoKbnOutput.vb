@@ -450,7 +450,7 @@ Partial Public Class frmZaiMsBumonJigyoKbnOutput
     ''' <remarks>
     ''' </remarks>
     '''----------------------------------------------------------------------
-    Private Sub uclBaseFunction_SF7KeyDown() Handles uclFunction.SF3KeyDown
+    Private Sub uclBaseFunction_SF3KeyDown() Handles uclFunction.SF3KeyDown
         Try
             '案内後退 活性判定
             If uclFunction.SF3Enabled = False Then
