@@ -62,8 +62,8 @@ Partial Public Class frmZaiMsFintechSetting
                         ' GetData runs before the gateway call so that the edited values are in
                         ' fintechData when it is sent.
                         GetData()
-                        Dim tblgw As New ServiceGateway.ZaiMsFintechSettingBusinessLogicGW()
-                        tblgw.SetData(UserContext, fintechData)
+                        Dim logicGW As New ServiceGateway.ZaiMsFintechSettingBusinessLogicGW()
+                        logicGW.SetData(UserContext, fintechData)
                     End If
                 End If
             Finally
