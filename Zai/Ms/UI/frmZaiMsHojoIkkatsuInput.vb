@@ -694,24 +694,24 @@ Public Class frmZaiMsHojoIkkatsuInput
 
 
             ' Thirty slots, matching the account sheet's MaxMRows of 30 set in the designer;
-            ' cib counts how many are filled.
+            ' cntKanjoKamoku counts how many are filled.
             Dim arrKanjoKamoku(29) As Integer '勘定科目コードを格納するための配列
             Dim cntHojoKamoku As Integer        '補助科目シートの補助科目数
             cntHojoKamoku = Me.dgdHojoKamoku.MaxMRows()
 
-            Dim cib As Integer = 0
+            Dim cntKanjoKamoku As Integer = 0
             Dim i As Integer
             '勘定科目コードを取得
             For i = 0 To Me.dgdKanjoKamoku.MaxMRows - 1
                 ' Blank rows are skipped, so the codes are packed to the front of the array
                 ' whatever rows they were typed in.
                 If (Not Me.dgdKanjoKamoku.Item(i, 0, 0).Text.Trim().Equals("")) Then
-                    arrKanjoKamoku(cib) = zNRNS.NInt(Me.dgdKanjoKamoku.Item(i, 0, 0).Text)
-                    cib = cib + 1
+                    arrKanjoKamoku(cntKanjoKamoku) = zNRNS.NInt(Me.dgdKanjoKamoku.Item(i, 0, 0).Text)
+                    cntKanjoKamoku = cntKanjoKamoku + 1
                 End If
             Next
             '補助科目がない場合
-            If cntHojoKamoku.Equals(0) OrElse cib.Equals(0) Then
+            If cntHojoKamoku.Equals(0) OrElse cntKanjoKamoku.Equals(0) Then
                 '補助科目が存在しないエラーメッセージ表示
                 Call UIUtil.ShowMessage(Me.UserContext, "Zai_Err_TargetNoData", "", "", "", "", "", "")
                 ' Nothing is copied when either side is empty: no sub-accounts left on the
@@ -749,17 +749,17 @@ Public Class frmZaiMsHojoIkkatsuInput
                 Next
             Next
             'コピー先の科目設定
-            Dim arrKamoku(cib - 1) As Integer
+            Dim arrKamoku(cntKanjoKamoku - 1) As Integer
             ' arrKamoku was sized from the count of non-empty rows, e.g. codes in rows 0, 3
-            ' and 7 give cib = 3. cib is reset here to serve as its write index.
-            cib = 0
+            ' and 7 give cntKanjoKamoku = 3. cntKanjoKamoku is reset here to serve as its write index.
+            cntKanjoKamoku = 0
             For i = 0 To arrKanjoKamoku.Length - 1
-                ' Slots from cib onward in arrKanjoKamoku were never filled and stay 0, so a
+                ' Slots from cntKanjoKamoku onward in arrKanjoKamoku were never filled and stay 0, so a
                 ' zero entry marks the unused tail; each code kept is converted to its
                 ' internal ID.
                 If Not (arrKanjoKamoku(i) = 0) Then
-                    arrKamoku(cib) = Me.guiKamokuGuide.GetKamokuNaibuID(arrKanjoKamoku(i))
-                    cib = cib + 1
+                    arrKamoku(cntKanjoKamoku) = Me.guiKamokuGuide.GetKamokuNaibuID(arrKanjoKamoku(i))
+                    cntKanjoKamoku = cntKanjoKamoku + 1
                 End If
             Next
 
