@@ -69,13 +69,13 @@ Partial Public Class frmZaiMsHojoKamokuInput
                     Next
 
                     ' コピーされたデータを貼り付ける
-                    Dim fuga = frmCopy.InyoHojoInfoData
+                    Dim inyoHojoInfoData = frmCopy.InyoHojoInfoData
 
-                    If fuga IsNot Nothing Then
+                    If inyoHojoInfoData IsNot Nothing Then
 
-                        For i As Integer = 0 To fuga.HojoKamokuDs.M_ZaiHojoKamoku.Count - 1
+                        For i As Integer = 0 To inyoHojoInfoData.HojoKamokuDs.M_ZaiHojoKamoku.Count - 1
                             Dim masterRow As ZaiHojoKamokuData.M_ZaiHojoKamokuRow = hojoKamokuData.M_ZaiHojoKamoku.NewM_ZaiHojoKamokuRow
-                            masterRow.ItemArray = fuga.HojoKamokuDs.M_ZaiHojoKamoku(i).ItemArray
+                            masterRow.ItemArray = inyoHojoInfoData.HojoKamokuDs.M_ZaiHojoKamoku(i).ItemArray
                             hojoKamokuData.M_ZaiHojoKamoku.AddM_ZaiHojoKamokuRow(masterRow)
                         Next
 
@@ -197,9 +197,9 @@ Partial Public Class frmZaiMsHojoKamokuInput
 
                     ' 排他制御
                     If ZaiFwUIUtil.IsMultiUserEnable Then
-                        Dim masterEBL As New Fw.UI.ServiceGateway.ZaiFwCommonLogicGW
-                        masterEBL.SetMasterUpdate(Me.UserContext, ZaiFwConst.UpdateMaster.Master, "", "", Nothing, Nothing)
-                        masterEBL = Nothing
+                        Dim commonLogicGW As New Fw.UI.ServiceGateway.ZaiFwCommonLogicGW
+                        commonLogicGW.SetMasterUpdate(Me.UserContext, ZaiFwConst.UpdateMaster.Master, "", "", Nothing, Nothing)
+                        commonLogicGW = Nothing
                     End If
 
                     'マスタデータ全処理
