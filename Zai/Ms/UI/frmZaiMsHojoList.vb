@@ -334,7 +334,7 @@ Partial Public Class frmZaiMsHojoList
         Dim ds1 As New CZaiSelectKamokuData
         Dim row As DataRow
 
-        Dim Horei As ZaiHojoKamokuData.M_ZaiHojoKamokuRow()
+        Dim Hojo As ZaiHojoKamokuData.M_ZaiHojoKamokuRow()
         Dim Kanjo As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow()
 
         'シートの選択範囲を取得
@@ -372,13 +372,13 @@ Partial Public Class frmZaiMsHojoList
 
                 'コードから内部ID検索
                 Kanjo = CType(uclKamokuCode.GuideData.M_ZaiKanjoKamoku.Select("KamokuCode =" & Kamokucode), ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow())
-                Horei = CType(hojoKamoku.M_ZaiHojoKamoku.Select("HojoCode =" & hojoKamokuCode & _
+                Hojo = CType(hojoKamoku.M_ZaiHojoKamoku.Select("HojoCode =" & hojoKamokuCode & _
                                                                 " AND KamokuNaibuID =" & Kanjo(0).KamokuNaibuID), ZaiHojoKamokuData.M_ZaiHojoKamokuRow())
 
                 '返す補助科目を指定
                 row = ds1.Tables("C_ZaiSelectKamoku").NewRow()
-                row("KamokuNaibuID") = Horei(0).KamokuNaibuID
-                row("HojoNaibuID") = Horei(0).HojoNaibuID
+                row("KamokuNaibuID") = Hojo(0).KamokuNaibuID
+                row("HojoNaibuID") = Hojo(0).HojoNaibuID
                 ds1.C_ZaiSelectKamoku.AddC_ZaiSelectKamokuRow(CType(row, CZaiSelectKamokuData.C_ZaiSelectKamokuRow))
 
             Next
