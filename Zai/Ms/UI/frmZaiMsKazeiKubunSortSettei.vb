@@ -526,12 +526,12 @@ Public Class frmZaiMsKazeiKubunSortSettei
             ' Runs only after data has gone to the service.
             If ZaiFwUIUtil.IsMultiUserEnable Then
                 If updateData.ZaiBasicInfo IsNot Nothing Then
-                    Dim fwkcmlgc As New Fw.UI.ServiceGateway.ZaiFwCommonLogicGW
-                    fwkcmlgc.SetMasterUpdate(UserContext, ZaiFwConst.UpdateMaster.ZaiBasicInfo, String.Empty, String.Empty, Nothing, Nothing)
+                    Dim commonLogicGW As New Fw.UI.ServiceGateway.ZaiFwCommonLogicGW
+                    commonLogicGW.SetMasterUpdate(UserContext, ZaiFwConst.UpdateMaster.ZaiBasicInfo, String.Empty, String.Empty, Nothing, Nothing)
                 End If
 
-                Dim fwkcmlgc2 As New Fw.UI.ServiceGateway.ZaiFwCommonLogicGW
-                fwkcmlgc2.SetMasterUpdate(UserContext, ZaiFwConst.UpdateMaster.ZaiFwKazeiKbn, String.Empty, String.Empty, Nothing, Nothing)
+                Dim commonLogicGW2 As New Fw.UI.ServiceGateway.ZaiFwCommonLogicGW
+                commonLogicGW2.SetMasterUpdate(UserContext, ZaiFwConst.UpdateMaster.ZaiFwKazeiKbn, String.Empty, String.Empty, Nothing, Nothing)
             End If
         End If
 
