@@ -204,7 +204,7 @@ Partial Public Class frmZaiMsKeyTekiyoInput
 		Dim active_row As Integer
 		Dim keyTekiyoKey As String
 		Dim filter As String
-		Dim metOkMeisaiData As ZaiTekiyoKeyData.M_ZaiTekiyoKeyRow() = Nothing
+		Dim tekiyoKeyItem As ZaiTekiyoKeyData.M_ZaiTekiyoKeyRow() = Nothing
 		Dim keyTekiyoNaibuID As Integer = -1
 		Dim DefaultData As ZaiFw2KazeiKbnbetsuShohizeiKbnDefaultSetteiOutputData
 
@@ -248,11 +248,11 @@ Partial Public Class frmZaiMsKeyTekiyoInput
 		keyTekiyoKey = HenshuKeyTekiyoKey(shtTekiyoKey.Item(0, active_row).Text)
 		' Single quotes are doubled for the DataTable.Select literal and trailing spaces are
 		' trimmed, e.g. AB'C becomes 'AB''C'.
-		metOkMeisaiData = DirectCast(tekiyoKeyData.M_ZaiTekiyoKey.Select(String.Format("KeyTekiyoKey = '{0}'", keyTekiyoKey.TrimEnd.Replace("'", "''"))), Global.Jalnorex.Ixvorio.Zai.Fw.Data.ZaiTekiyoKeyData.M_ZaiTekiyoKeyRow())
+		tekiyoKeyItem = DirectCast(tekiyoKeyData.M_ZaiTekiyoKey.Select(String.Format("KeyTekiyoKey = '{0}'", keyTekiyoKey.TrimEnd.Replace("'", "''"))), Global.Jalnorex.Ixvorio.Zai.Fw.Data.ZaiTekiyoKeyData.M_ZaiTekiyoKeyRow())
 		' With no matching key, the ID stays -1, the filter returns no detail rows, and the
 		' empty-row path below runs.
-		If metOkMeisaiData.Length <> 0 Then
-			keyTekiyoNaibuID = metOkMeisaiData(0).KeyTekiyoNaibuID
+		If tekiyoKeyItem.Length <> 0 Then
+			keyTekiyoNaibuID = tekiyoKeyItem(0).KeyTekiyoNaibuID
 		End If
 
 		filter = String.Format("keyTekiyoNaibuID = {0}", keyTekiyoNaibuID)
