@@ -434,10 +434,10 @@ Public Class frmZaiMsNenkanYosanInyo
 
         Try
             Dim kanjoujisyuCZaiTsukisuData As CZaiTsukisuData
-            Dim ClaiManagerData As ZaiFwTsukisuCalcLogicGW = New ZaiFwTsukisuCalcLogicGW
+            Dim clsZaiFwTsukisuCalcLogicGW As ZaiFwTsukisuCalcLogicGW = New ZaiFwTsukisuCalcLogicGW
 
             '事業年度の最終月を取得
-            kanjoujisyuCZaiTsukisuData = ClaiManagerData.GetTsukiInfo(UserContext, 1)
+            kanjoujisyuCZaiTsukisuData = clsZaiFwTsukisuCalcLogicGW.GetTsukiInfo(UserContext, 1)
             ' Month of the twelfth entry returned by GetTsukiInfo, taken as the last month of the
             ' business year.
             tsuki12 = kanjoujisyuCZaiTsukisuData.C_ZaiTsukisu.Item(11).Tsuki
@@ -704,7 +704,7 @@ Public Class frmZaiMsNenkanYosanInyo
                                     If shtYosan(itemIndex, selectRow).Text.Length >= 4 Then
                                         Dim mae As String = Strings.RemoveSpace(shtYosan(itemIndex, selectRow).Text)
 
-                                        Dim flame As String = String.Empty
+                                        Dim ato As String = String.Empty
 
                                         ' Drops the last four characters of the displayed text and
                                         ' appends "000". The last four are taken to be the
@@ -712,10 +712,10 @@ Public Class frmZaiMsNenkanYosanInyo
                                         ' Example: "135,801" becomes "135000" and "-1,234" becomes
                                         ' "-1000". Shorter texts become "0".
                                         Dim kugiri As Integer = Strings.RemoveSpace(shtYosan(itemIndex, selectRow).Text).Length - 4
-                                        flame = mae.Substring(0, kugiri)
-                                        flame = flame & "000"
+                                        ato = mae.Substring(0, kugiri)
+                                        ato = ato & "000"
 
-                                        shtYosan(itemIndex, selectRow).Text = flame
+                                        shtYosan(itemIndex, selectRow).Text = ato
 
                                     Else
                                         '0を入れる
