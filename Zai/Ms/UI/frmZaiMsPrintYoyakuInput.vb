@@ -208,7 +208,7 @@ Public Class frmZaiMsPrintYoyakuInput
     Private Sub frmZaiMsPrintYoyakuInput_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
 
         Dim _drPrintYoyakuRows As DataRow()
-        Dim _irwPrintYoyaku As ZaiPrintYoyakuData.M_ZaiPrintYoyakuRow
+        Dim _drPrintYoyakuRow As ZaiPrintYoyakuData.M_ZaiPrintYoyakuRow
         Dim _intCounter As Integer
 
         Try
@@ -220,20 +220,20 @@ Public Class frmZaiMsPrintYoyakuInput
             '印刷予約データの書き込み
             For _intCounter = 0 To _drPrintYoyakuRows.Length - 1
 
-                _irwPrintYoyaku = _drPrintYoyakuRows(_intCounter)
-                _irwPrintYoyaku.NNumberOfCopy1 = shtPrintYoyakuInput.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.NumberOfCopy1, _intCounter))
-                _irwPrintYoyaku.NNumberOfCopy2 = shtPrintYoyakuInput.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.NumberOfCopy2, _intCounter))
-                _irwPrintYoyaku.NNumberOfCopy3 = shtPrintYoyakuInput.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.NumberOfCopy3, _intCounter))
-                _irwPrintYoyaku.NNumberOfCopy4 = shtPrintYoyakuInput.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.NumberOfCopy4, _intCounter))
-                _irwPrintYoyaku.NNumberOfCopy5 = shtPrintYoyakuInput.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.NumberOfCopy5, _intCounter))
-                _irwPrintYoyaku.NNumberOfCopy6 = shtPrintYoyakuInput.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.NumberOfCopy6, _intCounter))
-                _irwPrintYoyaku.NNumberOfCopy7 = shtPrintYoyakuInput.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.NumberOfCopy7, _intCounter))
-                _irwPrintYoyaku.NNumberOfCopy8 = shtPrintYoyakuInput.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.NumberOfCopy8, _intCounter))
-                _irwPrintYoyaku.NNumberOfCopy9 = shtPrintYoyakuInput.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.NumberOfCopy9, _intCounter))
-                _irwPrintYoyaku.NNumberOfCopy10 = shtPrintYoyakuInput.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.NumberOfCopy10, _intCounter))
-                _irwPrintYoyaku.NNumberOfCopy11 = shtPrintYoyakuInput.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.NumberOfCopy11, _intCounter))
-                _irwPrintYoyaku.NNumberOfCopy12 = shtPrintYoyakuInput.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.NumberOfCopy12, _intCounter))
-                _irwPrintYoyaku.NNumberOfCopy13 = shtPrintYoyakuInput.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.NumberOfCopy13, _intCounter))
+                _drPrintYoyakuRow = _drPrintYoyakuRows(_intCounter)
+                _drPrintYoyakuRow.NNumberOfCopy1 = shtPrintYoyakuInput.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.NumberOfCopy1, _intCounter))
+                _drPrintYoyakuRow.NNumberOfCopy2 = shtPrintYoyakuInput.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.NumberOfCopy2, _intCounter))
+                _drPrintYoyakuRow.NNumberOfCopy3 = shtPrintYoyakuInput.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.NumberOfCopy3, _intCounter))
+                _drPrintYoyakuRow.NNumberOfCopy4 = shtPrintYoyakuInput.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.NumberOfCopy4, _intCounter))
+                _drPrintYoyakuRow.NNumberOfCopy5 = shtPrintYoyakuInput.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.NumberOfCopy5, _intCounter))
+                _drPrintYoyakuRow.NNumberOfCopy6 = shtPrintYoyakuInput.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.NumberOfCopy6, _intCounter))
+                _drPrintYoyakuRow.NNumberOfCopy7 = shtPrintYoyakuInput.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.NumberOfCopy7, _intCounter))
+                _drPrintYoyakuRow.NNumberOfCopy8 = shtPrintYoyakuInput.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.NumberOfCopy8, _intCounter))
+                _drPrintYoyakuRow.NNumberOfCopy9 = shtPrintYoyakuInput.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.NumberOfCopy9, _intCounter))
+                _drPrintYoyakuRow.NNumberOfCopy10 = shtPrintYoyakuInput.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.NumberOfCopy10, _intCounter))
+                _drPrintYoyakuRow.NNumberOfCopy11 = shtPrintYoyakuInput.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.NumberOfCopy11, _intCounter))
+                _drPrintYoyakuRow.NNumberOfCopy12 = shtPrintYoyakuInput.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.NumberOfCopy12, _intCounter))
+                _drPrintYoyakuRow.NNumberOfCopy13 = shtPrintYoyakuInput.GetDBValue(New GrapeCity.Win.ElTabelle.Position(SheetColumn.NumberOfCopy13, _intCounter))
 
             Next
 
@@ -515,15 +515,15 @@ Public Class frmZaiMsPrintYoyakuInput
         End If
 
         Dim _position, _upperPosition As Integer
-        Dim _srtPosition As GrapeCity.Win.ElTabelle.Position
+        Dim _activePosition As GrapeCity.Win.ElTabelle.Position
         Dim _drPrintYoyaku As DataRow()
-        Dim _pdpMotoPrintYoyaku As ZaiPrintYoyakuData.M_ZaiPrintYoyakuRow
-        Dim _pdpSakiPrintYoyaku As ZaiPrintYoyakuData.M_ZaiPrintYoyakuRow
+        Dim _drMotoPrintYoyaku As ZaiPrintYoyakuData.M_ZaiPrintYoyakuRow
+        Dim _drSakiPrintYoyaku As ZaiPrintYoyakuData.M_ZaiPrintYoyakuRow
         Dim _sortNumber As Integer
 
         'カレントを取得
-        _srtPosition = shtPrintYoyakuInput.ActivePosition
-        _position = _srtPosition.Row
+        _activePosition = shtPrintYoyakuInput.ActivePosition
+        _position = _activePosition.Row
         ' Used only after the range check below confirms a row above exists.
         _upperPosition = _position - 1
 
@@ -555,14 +555,14 @@ Public Class frmZaiMsPrintYoyakuInput
             ' Sheet row N is taken to be the Nth row of the whole table in SortNumber order, so
             ' the sheet must list every row of M_ZaiPrintYoyaku in that order or the wrong data
             ' rows change places.
-            _pdpMotoPrintYoyaku = _drPrintYoyaku(_position)
-            _pdpSakiPrintYoyaku = _drPrintYoyaku(_upperPosition)
+            _drMotoPrintYoyaku = _drPrintYoyaku(_position)
+            _drSakiPrintYoyaku = _drPrintYoyaku(_upperPosition)
             ' Only the two SortNumbers are exchanged; no row is moved in the table. For example,
             ' rows with SortNumber 30 (above) and 40 (below) become 40 and 30, so a later sort by
             ' SortNumber matches the new sheet order.
-            _sortNumber = _pdpMotoPrintYoyaku.SortNumber
-            _pdpMotoPrintYoyaku.SortNumber = _pdpSakiPrintYoyaku.SortNumber
-            _pdpSakiPrintYoyaku.SortNumber = _sortNumber
+            _sortNumber = _drMotoPrintYoyaku.SortNumber
+            _drMotoPrintYoyaku.SortNumber = _drSakiPrintYoyaku.SortNumber
+            _drSakiPrintYoyaku.SortNumber = _sortNumber
 
             shtPrintYoyakuInput.Redraw = True
         Else
@@ -584,15 +584,15 @@ Public Class frmZaiMsPrintYoyakuInput
         End If
 
         Dim _position, _downPosition As Integer
-        Dim _srtPosition As GrapeCity.Win.ElTabelle.Position
+        Dim _activePosition As GrapeCity.Win.ElTabelle.Position
         Dim _drPrintYoyaku As DataRow()
-        Dim _pdpMotoPrintYoyaku As ZaiPrintYoyakuData.M_ZaiPrintYoyakuRow
-        Dim _pdpSakiPrintYoyaku As ZaiPrintYoyakuData.M_ZaiPrintYoyakuRow
+        Dim _drMotoPrintYoyaku As ZaiPrintYoyakuData.M_ZaiPrintYoyakuRow
+        Dim _drSakiPrintYoyaku As ZaiPrintYoyakuData.M_ZaiPrintYoyakuRow
         Dim _sortNumber As Integer
 
         'カレントを取得
-        _srtPosition = shtPrintYoyakuInput.ActivePosition
-        _position = _srtPosition.Row
+        _activePosition = shtPrintYoyakuInput.ActivePosition
+        _position = _activePosition.Row
         _downPosition = _position + 1
 
         ' A row below must exist: the last row (MaxRows - 1) is excluded. With MaxRows 5, row 4
@@ -615,11 +615,11 @@ Public Class frmZaiMsPrintYoyakuInput
 
             '印刷予約データの行を入れ替え
             _drPrintYoyaku = PrintYoyakuData.M_ZaiPrintYoyaku.Select("", "SortNumber")
-            _pdpMotoPrintYoyaku = _drPrintYoyaku(_position)
-            _pdpSakiPrintYoyaku = _drPrintYoyaku(_downPosition)
-            _sortNumber = _pdpMotoPrintYoyaku.SortNumber
-            _pdpMotoPrintYoyaku.SortNumber = _pdpSakiPrintYoyaku.SortNumber
-            _pdpSakiPrintYoyaku.SortNumber = _sortNumber
+            _drMotoPrintYoyaku = _drPrintYoyaku(_position)
+            _drSakiPrintYoyaku = _drPrintYoyaku(_downPosition)
+            _sortNumber = _drMotoPrintYoyaku.SortNumber
+            _drMotoPrintYoyaku.SortNumber = _drSakiPrintYoyaku.SortNumber
+            _drSakiPrintYoyaku.SortNumber = _sortNumber
 
             shtPrintYoyakuInput.Redraw = True
         Else
