@@ -120,7 +120,7 @@ Partial Public Class frmZaiMsRensoTekiyoInput
 
 				'--付け加え分
 				If zeiritsuKbnList.Length <> 0 Then
-						Dim BbbList As New List(Of String)
+						Dim usedZeiritsuKbnList As New List(Of String)
 						Dim dw As New System.Data.DataView(tekiyoRensoData.M_ZaiTekiyoRenso)
 
 
@@ -128,7 +128,7 @@ Partial Public Class frmZaiMsRensoTekiyoInput
 						' this account's. A rate that is not normally displayed stays
 						' selectable where data already uses it.
 						For Each dr As System.Data.DataRow In dw.ToTable(True, "ZeiRituKbn").Rows
-								BbbList.Add(NStr(dr.Item("ZeiRituKbn")))
+								usedZeiritsuKbnList.Add(NStr(dr.Item("ZeiRituKbn")))
 						Next
 						'--付け加え分
 
@@ -137,7 +137,7 @@ Partial Public Class frmZaiMsRensoTekiyoInput
 						' a rate is skipped. The leading empty item shifts them by one
 						' more.
 						For i As Integer = 0 To zeiritsuKbnList.Length - 1
-								If zeiritsuKbnList(i).DisplayKbn OrElse BbbList.Contains(zeiritsuKbnList(i).ZeiritsuKbn) Then
+								If zeiritsuKbnList(i).DisplayKbn OrElse usedZeiritsuKbnList.Contains(zeiritsuKbnList(i).ZeiritsuKbn) Then
 										zeiritsuComboBoxEditor.Items.Add(GetZeiritsuText(i))
 								End If
 						Next i
