@@ -554,8 +554,8 @@ Partial Public Class frmZaiMsRensoTekiyoInput
             Next
         End If
 
-        ' 使用回数を引き継ぐneiborhoodKamokuNaibuIDを用意
-        Dim neiborhoodKamokuNaibuID As Integer = 0
+        ' 使用回数を引き継ぐuseCountを用意
+        Dim useCount As Integer = 0
         ' 連想キーIDを利用する
         Dim tekiyoRensoNumber As Integer = 1
 
@@ -569,7 +569,7 @@ Partial Public Class frmZaiMsRensoTekiyoInput
         ' Rows whose Tekiyo is blank or only spaces are not stored, even when they carry class
         ' values.
         For nRow As Integer = 0 To dgdRensoTekiyo.MaxMRows - 1
-            neiborhoodKamokuNaibuID = 0
+            useCount = 0
 
             ' removeするとcounterは存在しない行を空振るため、フラグで制御。つまり行空ぶら無ければ処理
             If rowNumber.Count <> 0 Then
@@ -581,7 +581,7 @@ Partial Public Class frmZaiMsRensoTekiyoInput
                     ' grid row not listed in rowNumber gets UseCount 0.
                     If nRow.Equals(CInt(rowNumber(counter))) Then
                         ' DBから取得した使用数を設定
-                        neiborhoodKamokuNaibuID = newRencoData.M_ZaiTekiyoRenso(counter).UseCount
+                        useCount = newRencoData.M_ZaiTekiyoRenso(counter).UseCount
 
                         ' 次のレコードへ移動
                         counter += 1
@@ -607,7 +607,7 @@ Partial Public Class frmZaiMsRensoTekiyoInput
                 ' Only rows with text get a number, counting from 1 with no gaps. If grid rows 0
                 ' and 2 have text and row 1 is blank, they are stored as numbers 1 and 2.
                 drADO.NRensoTekiyoNumber = tekiyoRensoNumber
-                drADO.NUseCount = neiborhoodKamokuNaibuID
+                drADO.NUseCount = useCount
                 drADO.NTekiyo = Me.dgdRensoTekiyo.Controller.GetDBValue(New MPosition(nRow, TekiyoRensoColumn.Tekiyo, 0))
                 drADO.NFurigana = Me.dgdRensoTekiyo.Controller.GetDBValue(New MPosition(nRow, TekiyoRensoColumn.Furigana, 0))
                 drADO.NKazeiKbn = Me.dgdRensoTekiyo.Controller.GetDBValue(New MPosition(nRow, TekiyoRensoColumn.Kazei, 0))
