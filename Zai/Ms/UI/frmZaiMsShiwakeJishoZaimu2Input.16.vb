@@ -611,7 +611,7 @@ Partial Public Class frmZaiMsShiwakeJishoZaimu2Input
 
         Dim kanjoKamoku As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow
         Dim retKanjoKamoku As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow
-        Dim myholder As New ZaiKanjoKamokuData
+        Dim kanjoKamokuData As New ZaiKanjoKamokuData
 
         ' The result holds 0, 1 or 2 rows. Example: debit and credit both on KamokuNaibuID 12
         ' give one row. Debit empty and credit set gives just the credit row.
@@ -619,20 +619,20 @@ Partial Public Class frmZaiMsShiwakeJishoZaimu2Input
         retKanjoKamoku = uclKashiKamokuCode.GetSelectRow()
 
         If kanjoKamoku IsNot Nothing Then
-            myholder.M_ZaiKanjoKamoku.ImportRow(kanjoKamoku)
+            kanjoKamokuData.M_ZaiKanjoKamoku.ImportRow(kanjoKamoku)
         End If
 
         If retKanjoKamoku IsNot Nothing Then
             If kanjoKamoku IsNot Nothing Then
                 If kanjoKamoku.KamokuNaibuID <> retKanjoKamoku.KamokuNaibuID Then
-                    myholder.M_ZaiKanjoKamoku.ImportRow(retKanjoKamoku)
+                    kanjoKamokuData.M_ZaiKanjoKamoku.ImportRow(retKanjoKamoku)
                 End If
             Else
-                myholder.M_ZaiKanjoKamoku.ImportRow(retKanjoKamoku)
+                kanjoKamokuData.M_ZaiKanjoKamoku.ImportRow(retKanjoKamoku)
             End If
         End If
 
-        Return myholder
+        Return kanjoKamokuData
 
     End Function
 
@@ -646,7 +646,7 @@ Partial Public Class frmZaiMsShiwakeJishoZaimu2Input
         Dim retKanjoKamoku As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow
         Dim hojoKamoku As ZaiHojoKamokuData.M_ZaiHojoKamokuRow
         Dim retHojoKamoku As ZaiHojoKamokuData.M_ZaiHojoKamokuRow
-        Dim myholder As New ZaiHojoKamokuData
+        Dim hojoKamokuData As New ZaiHojoKamokuData
 
         kanjoKamoku = uclKariKamokuCode.GetSelectRow()
         retKanjoKamoku = uclKashiKamokuCode.GetSelectRow()
@@ -654,7 +654,7 @@ Partial Public Class frmZaiMsShiwakeJishoZaimu2Input
         retHojoKamoku = uclKashiHojoCode.GetSelectRow()
 
         If hojoKamoku IsNot Nothing Then
-            myholder.M_ZaiHojoKamoku.ImportRow(hojoKamoku)
+            hojoKamokuData.M_ZaiHojoKamoku.ImportRow(hojoKamoku)
         End If
 
         If retHojoKamoku IsNot Nothing Then
@@ -663,14 +663,14 @@ Partial Public Class frmZaiMsShiwakeJishoZaimu2Input
                 ' HojoNaibuID match. The same sub-account ID under different accounts adds
                 ' both rows.
                 If hojoKamoku.KamokuNaibuID <> retHojoKamoku.KamokuNaibuID OrElse hojoKamoku.HojoNaibuID <> retHojoKamoku.HojoNaibuID Then
-                    myholder.M_ZaiHojoKamoku.ImportRow(retHojoKamoku)
+                    hojoKamokuData.M_ZaiHojoKamoku.ImportRow(retHojoKamoku)
                 End If
             Else
-                myholder.M_ZaiHojoKamoku.ImportRow(retHojoKamoku)
+                hojoKamokuData.M_ZaiHojoKamoku.ImportRow(retHojoKamoku)
             End If
         End If
 
-        Return myholder
+        Return hojoKamokuData
 
     End Function
 
@@ -682,27 +682,27 @@ Partial Public Class frmZaiMsShiwakeJishoZaimu2Input
 
         Dim bumon As CmmZaiKomonsakiBumonInfoData.M_CmmZaiKomonsakiBumonInfoRow
         Dim retBumon As CmmZaiKomonsakiBumonInfoData.M_CmmZaiKomonsakiBumonInfoRow
-        Dim myholder As New CmmZaiKomonsakiBumonInfoData
+        Dim bumonData As New CmmZaiKomonsakiBumonInfoData
 
         bumon = uclKariBumonCode.GetSelectRow()
         retBumon = uclKashiBumonCode.GetSelectRow()
 
         If bumon IsNot Nothing Then
-            myholder.M_CmmZaiKomonsakiBumonInfo.ImportRow(bumon)
+            bumonData.M_CmmZaiKomonsakiBumonInfo.ImportRow(bumon)
         End If
 
         If retBumon IsNot Nothing Then
             If bumon IsNot Nothing Then
                 ' Departments are compared by BumonNaibuID alone.
                 If bumon.BumonNaibuID <> retBumon.BumonNaibuID Then
-                    myholder.M_CmmZaiKomonsakiBumonInfo.ImportRow(retBumon)
+                    bumonData.M_CmmZaiKomonsakiBumonInfo.ImportRow(retBumon)
                 End If
             Else
-                myholder.M_CmmZaiKomonsakiBumonInfo.ImportRow(retBumon)
+                bumonData.M_CmmZaiKomonsakiBumonInfo.ImportRow(retBumon)
             End If
         End If
 
-        Return myholder
+        Return bumonData
 
     End Function
 
