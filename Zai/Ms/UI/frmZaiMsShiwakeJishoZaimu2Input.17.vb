@@ -407,15 +407,15 @@ Partial Public Class frmZaiMsShiwakeJishoZaimu2Input
         Dim result As Boolean = False
 
         Dim inputKbn As Object
-        Dim kagiKbn As Integer
+        Dim kazeiKbn As Integer
 
         ' The debit controls use debit values. Any other sender is treated as credit.
         If sender Is uclKariInputKbn OrElse sender Is uclKariZeiritsuKbn OrElse sender Is uclKariKazeiKbn OrElse sender Is uclKariSeikyuKbn Then
             inputKbn = uclKariInputKbn.DBValue
-            kagiKbn = NullReplace.NInt(uclKariKazeiKbn.DBValue)
+            kazeiKbn = NullReplace.NInt(uclKariKazeiKbn.DBValue)
         Else
             inputKbn = uclKashiInputKbn.DBValue
-            kagiKbn = NullReplace.NInt(uclKashiKazeiKbn.DBValue)
+            kazeiKbn = NullReplace.NInt(uclKashiKazeiKbn.DBValue)
         End If
 
         ' In Edit mode with an input category set, the field always takes focus unless isSkip asks
