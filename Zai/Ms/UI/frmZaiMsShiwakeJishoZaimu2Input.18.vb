@@ -506,20 +506,20 @@ Partial Public Class frmZaiMsShiwakeJishoZaimu2Input
     ''' <returns></returns>
     Private Function CheckSeikyuKbnControlKbn(ByVal status As SeikyuControlKbn) As Boolean
         ' Missing rows become empty objects, so an unknown billing category matches no status.
-        Dim kshi As ZaiFwSeikyuKbnData = GetSeikyuKbnData(Me.uclKariSeikyuKbn.DBValue.ToString)
-        If kshi Is Nothing Then
-            kshi = New ZaiFwSeikyuKbnData
+        Dim kariSeikyuKbnData As ZaiFwSeikyuKbnData = GetSeikyuKbnData(Me.uclKariSeikyuKbn.DBValue.ToString)
+        If kariSeikyuKbnData Is Nothing Then
+            kariSeikyuKbnData = New ZaiFwSeikyuKbnData
         End If
 
-        Dim ksas As ZaiFwSeikyuKbnData = GetSeikyuKbnData(Me.uclKashiSeikyuKbn.DBValue.ToString)
-        If ksas Is Nothing Then
-            ksas = New ZaiFwSeikyuKbnData
+        Dim kashiSeikyuKbnData As ZaiFwSeikyuKbnData = GetSeikyuKbnData(Me.uclKashiSeikyuKbn.DBValue.ToString)
+        If kashiSeikyuKbnData Is Nothing Then
+            kashiSeikyuKbnData = New ZaiFwSeikyuKbnData
         End If
 
         ' CStr on the enum yields its numeric value, so status must share the string codes used in
         ' ControlKbn. Either side matching returns True.
-        If kshi.ControlKbn = CStr(status) OrElse
-           ksas.ControlKbn = CStr(status) Then
+        If kariSeikyuKbnData.ControlKbn = CStr(status) OrElse
+           kashiSeikyuKbnData.ControlKbn = CStr(status) Then
             Return True
         Else
             Return False
