@@ -505,10 +505,10 @@ Partial Public Class frmZaiMsShiwakeJishoZaimu2Input
 
             ' Cancel keeps the form open. Ari and Delete write to the database. Nashi closes
             ' without writing.
-            Dim isValidKikanzuiRet As Koushin = IsValidShiwakeJisho()
+            Dim isValidShiwakeJishoRet As Koushin = IsValidShiwakeJisho()
 
 
-            If isValidKikanzuiRet = Koushin.Cancel Then
+            If isValidShiwakeJishoRet = Koushin.Cancel Then
                 e.Cancel = True
                 ' The approval flag is cleared so that a later close is not taken as an
                 ' approval.
@@ -517,9 +517,9 @@ Partial Public Class frmZaiMsShiwakeJishoZaimu2Input
             End If
 
             ' Only Ari and Delete reach WriteDB. Nashi skips it.
-            If isValidKikanzuiRet = Koushin.Ari OrElse _
-                isValidKikanzuiRet = Koushin.Delete Then
-                WriteDB(isValidKikanzuiRet)
+            If isValidShiwakeJishoRet = Koushin.Ari OrElse _
+                isValidShiwakeJishoRet = Koushin.Delete Then
+                WriteDB(isValidShiwakeJishoRet)
 
             End If
 
@@ -530,11 +530,11 @@ Partial Public Class frmZaiMsShiwakeJishoZaimu2Input
                 Dim openFrmBase As frmZaiMsShiwakeJishoList = DirectCast(Me.myOwnerForm, frmZaiMsShiwakeJishoList)
 
 
-                If isValidKikanzuiRet = Koushin.Delete Then
+                If isValidShiwakeJishoRet = Koushin.Delete Then
                     ' KoushinKbn 2 tells the list screen that the template was deleted.
                     openFrmBase.KoushinKbn = 2
                     '仕訳辞書基本、仕訳辞書コード、変わったなら更新区分を1に設定
-                ElseIf isValidKikanzuiRet = Koushin.Nashi OrElse (Me.tmpJishoCode.Equals(Me.txtJishoCode.Text) AndAlso _
+                ElseIf isValidShiwakeJishoRet = Koushin.Nashi OrElse (Me.tmpJishoCode.Equals(Me.txtJishoCode.Text) AndAlso _
                         Me.tmpTekiyoName.Equals(Me.txtTorihikiTekiyoName.Text) AndAlso _
                         Me.tmpTekiyoNameFurigana.Equals(Me.txtTorihikiTekiyoNameFurigana.Text)) Then
                     ' 0 is also reported after a save when the code, name and furigana all
