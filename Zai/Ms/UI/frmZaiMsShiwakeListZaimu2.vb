@@ -683,8 +683,8 @@ Public Class frmZaiMsShiwakeListZaimu2
                 ' property. If the owner's owner is some other form, nothing is handed over,
                 ' and this screen still closes.
                 If GetType(frmZaiMsShiwakeJishoZaimu2Input).Name.Equals(myOwnerOwnerForm.FormID) Then
-                    Dim frmJishoInputNip As frmZaiMsShiwakeJishoZaimu2Input = DirectCast(myOwnerOwnerForm, frmZaiMsShiwakeJishoZaimu2Input)
-                    frmJishoInputNip.SelectTannitsuDenpyo = myDataHolder.SelecteShiwakeDenpyo
+                    Dim frmJishoInput As frmZaiMsShiwakeJishoZaimu2Input = DirectCast(myOwnerOwnerForm, frmZaiMsShiwakeJishoZaimu2Input)
+                    frmJishoInput.SelectTannitsuDenpyo = myDataHolder.SelecteShiwakeDenpyo
                 End If
                 MyBase.Close()
             Else
