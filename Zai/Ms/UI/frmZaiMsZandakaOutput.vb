@@ -84,15 +84,15 @@ Public Class frmZaiMsZandakaOutput
             Dim tsukisuCalc As New ZaiFwTsukisuCalcLogicGW
             Dim jigyoNenArray As ZaiFw6JigyoNendoData() = tsukisuCalc.GetJigyoNendo(Me.UserContext)
 
-            Dim dtmu As New DateUtil
+            Dim dateU As New DateUtil
             Dim strWarekishimemasu As String
             ' Items are added from the second-to-last element back to the first, so the last
             ' element is never listed. Combo index 0 must be the current period, because F9 maps
             ' index 0 to Toki. For example, with 6 elements, elements 4 to 0 fill combo positions
             ' 0 to 4.
             For i As Integer = jigyoNenArray.Length - 2 To 0 Step -1
-                Dim fromWareki As JapaneseEra = dtmu.ToJapaneseEra(jigyoNenArray(i).FromJigyoNendo)
-                Dim toWareki As JapaneseEra = dtmu.ToJapaneseEra(jigyoNenArray(i).ToJigyoNendo)
+                Dim fromWareki As JapaneseEra = dateU.ToJapaneseEra(jigyoNenArray(i).FromJigyoNendo)
+                Dim toWareki As JapaneseEra = dateU.ToJapaneseEra(jigyoNenArray(i).ToJigyoNendo)
                 strWarekishimemasu = String.Format("{0}{1}年{2}月{3}日～{4}{5}年{6}月{7}日", fromWareki.Era, fromWareki.Year, fromWareki.Month, fromWareki.Day, toWareki.Era, toWareki.Year, toWareki.Month, toWareki.Day)
 
                 Dim item As New GrapeCity.Win.Input.ComboItem
