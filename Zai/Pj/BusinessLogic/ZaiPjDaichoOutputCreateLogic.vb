@@ -36,7 +36,7 @@ Public Class ZaiPjDaichoOutputCreateLogic
         ' passed as True only when KessanShiwake is "1".
         Dim resultyosoData As CZaiProjectYosoZandakaData         ' 共通データ（予想残高）
         Dim yosanrow() As CZaiProjectYosanTotalData.C_ZaiProjectYosanTotalRow
-        Dim kotadaicho As ZaiPjDaichoOutputResultData            ' 出力データ
+        Dim outputData As ZaiPjDaichoOutputResultData            ' 出力データ
         Dim headerData As CZaiDaichoHeaderData                   ' ヘッダデータセット
         Dim footerData As CZaiDaichoFooterData                   ' フッダーデータセット
         Dim headerRow As CZaiDaichoHeaderData.C_ZaiDaichoHeaderRow   ' ヘッダデータロウ
@@ -74,7 +74,7 @@ Public Class ZaiPjDaichoOutputCreateLogic
         daichoDac = New ZaiPjDaichoDac
 
         '帳票データ生成
-        kotadaicho = New ZaiPjDaichoOutputResultData
+        outputData = New ZaiPjDaichoOutputResultData
 
         '基本情報取得
         dataDac = New ZaiBasicInfoDac
@@ -82,15 +82,15 @@ Public Class ZaiPjDaichoOutputCreateLogic
         ' Index 0 below assumes the basic-info query returns at least one row; an empty table
         ' throws here.
         dataInfo = DirectCast(dataDac.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID), ZaiBasicInfoData)
-        kotadaicho.DenshiChoboShiyoKbn = dataInfo.M_ZaiBasicInfo(0).DenshiChoboShiyoKbn
+        outputData.DenshiChoboShiyoKbn = dataInfo.M_ZaiBasicInfo(0).DenshiChoboShiyoKbn
 
         ' 帳票名称取得
-        kotadaicho.ProjectChohyoNameDs =
+        outputData.ProjectChohyoNameDs =
         DirectCast(projectChohyoNameDac.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID),
                    ZaiProjectChohyoNameData)
 
         '出力スタイル取得
-        kotadaicho.OutputStyleDs =
+        outputData.OutputStyleDs =
         DirectCast(outputStyleDac.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID),
                    ZaiOutputStyleData)
 
@@ -104,11 +104,11 @@ Public Class ZaiPjDaichoOutputCreateLogic
         resultyosoData = zandakaDac.SelectYosoZandakaData(userContext, daichoInputData.KiKbn, CBool(IIf(daichoInputData.KessanShiwake = "1", True, False)), True, False, True, "0", daichoInputData.FromProjectCode, daichoInputData.ToProjectCode, "", "")
 
         '工事台帳データ取得
-        kotadaicho.DaichoMeisaiDs = daichoDac.GetDaichoMeisaiData(userContext, daichoInputData)
+        outputData.DaichoMeisaiDs = daichoDac.GetDaichoMeisaiData(userContext, daichoInputData)
 
         'デフォルトの事業年度情報を取得
         outputJigyoNendo = New ZaiFw2OutputCommonLogic()
-        kotadaicho.OutputJigyoNendoData = outputJigyoNendo.GetOutputJigyoNendo(userContext, NullReplace.NInt(daichoInputData.KiKbn))
+        outputData.OutputJigyoNendoData = outputJigyoNendo.GetOutputJigyoNendo(userContext, NullReplace.NInt(daichoInputData.KiKbn))
 
         '工事台帳ヘッダーデータ
         headerData = New CZaiDaichoHeaderData
@@ -121,7 +121,7 @@ Public Class ZaiPjDaichoOutputCreateLogic
         ' Flags whether any detail row's ShohizeiInfoJodan ends with one of three marks; the
         ' result is passed to GetOutputKazeiKbnInfo below and affects only the tax display
         ' settings.
-        If kotadaicho.DaichoMeisaiDs.C_ZaiDaichoMeisai.Select("ShohizeiInfoJodan like '*＆' or ShohizeiInfoJodan like '*∬' or ShohizeiInfoJodan like '*§'").Length <> 0 Then
+        If outputData.DaichoMeisaiDs.C_ZaiDaichoMeisai.Select("ShohizeiInfoJodan like '*＆' or ShohizeiInfoJodan like '*∬' or ShohizeiInfoJodan like '*§'").Length <> 0 Then
             '+マークがついている場合
             isGetShohizeiInfoJodan = True
         End If
@@ -280,30 +280,30 @@ Public Class ZaiPjDaichoOutputCreateLogic
 
         Next
         ' 情報を取得できた場合
-        If kotadaicho.DaichoMeisaiDs.C_ZaiDaichoMeisai.Count > 0 Then
+        If outputData.DaichoMeisaiDs.C_ZaiDaichoMeisai.Count > 0 Then
 
             ' The flag depends only on detail rows; header and footer rows are built
             ' regardless.
-            kotadaicho.OutputDataFlg = True
+            outputData.OutputDataFlg = True
 
         Else
-            kotadaicho.OutputDataFlg = False
+            outputData.OutputDataFlg = False
 
         End If
 
         'ヘッダーデータセット設定
-        kotadaicho.DaichoHeaderDs = headerData
+        outputData.DaichoHeaderDs = headerData
 
         'フッダーデータセット設定
-        kotadaicho.DaichoFooterDs = footerData
+        outputData.DaichoFooterDs = footerData
 
         '消費税表示情報を設定
-        kotadaicho.OutputKazeiKbnInfo = outputJigyoNendo.GetOutputKazeiKbnInfo(kotadaicho.OutputStyleDs.M_ZaiOutputStyle(0).DaichoShohizeiInfoOutputKbn, kotadaicho.OutputStyleDs.M_ZaiOutputStyle(0).DaichoKazeiKbnOutputKbn, True, komonsakiInfoData.M_CmmKomonsakiInfo(0).ShirekojoAnbunKbn, komonsakiInfoData.M_CmmKomonsakiInfo(0).KazeiKbn, dataInfo.M_ZaiBasicInfo(0).MenzeiShohizeiCalcKbn, 40, isGetShohizeiInfoJodan, True)
+        outputData.OutputKazeiKbnInfo = outputJigyoNendo.GetOutputKazeiKbnInfo(outputData.OutputStyleDs.M_ZaiOutputStyle(0).DaichoShohizeiInfoOutputKbn, outputData.OutputStyleDs.M_ZaiOutputStyle(0).DaichoKazeiKbnOutputKbn, True, komonsakiInfoData.M_CmmKomonsakiInfo(0).ShirekojoAnbunKbn, komonsakiInfoData.M_CmmKomonsakiInfo(0).KazeiKbn, dataInfo.M_ZaiBasicInfo(0).MenzeiShohizeiCalcKbn, 40, isGetShohizeiInfoJodan, True)
 
 
         ' 事務所名称をデータセットへセット
 
-        kotadaicho.JimushoName = jimushoInfoData.M_CmmJimushoInfo(0).JimushoName
+        outputData.JimushoName = jimushoInfoData.M_CmmJimushoInfo(0).JimushoName
 
         'リソースの開放
         jimushoInfoData.Dispose()
@@ -316,7 +316,7 @@ Public Class ZaiPjDaichoOutputCreateLogic
         footerData.Dispose()
 
         'リターンコードの設定
-        Return kotadaicho
+        Return outputData
 
     End Function
 #End Region
