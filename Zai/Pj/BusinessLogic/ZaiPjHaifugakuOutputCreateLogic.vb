@@ -1057,13 +1057,13 @@ Public Class ZaiPjHaifugakuOutputCreateLogic
 										  ByVal kansetsuhiNaibuID As Integer, _
 										  ByVal projectNaibuID As Integer, _
 										  ByVal combinedFlag As Boolean)
-		Dim bootsuChohyoOrderExRow() As VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow
-		Dim bootsuOutputChohyoOrderExRow As VZaiKansetsuhiChohyoOrderExWorkData.V_ZaiKansetsuhiChohyoOrderExWorkRow
+		Dim chohyoOrderExRow() As VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow
+		Dim outputChohyoOrderExRow As VZaiKansetsuhiChohyoOrderExWorkData.V_ZaiKansetsuhiChohyoOrderExWorkRow
 
 		'帳票並び順拡張データからキーとなる行を抽出
-		bootsuChohyoOrderExRow = DirectCast(chohyoOrderEx.V_ZaiChohyoOrderEx.Select(String.Format("InyoKamokuNaibuID={0}", inyoKamokuNaibuID)),  _
+		chohyoOrderExRow = DirectCast(chohyoOrderEx.V_ZaiChohyoOrderEx.Select(String.Format("InyoKamokuNaibuID={0}", inyoKamokuNaibuID)),  _
 											VZaiChohyoOrderExData.V_ZaiChohyoOrderExRow())
-		bootsuOutputChohyoOrderExRow = OutputChohyoOrderExData.V_ZaiKansetsuhiChohyoOrderExWork.NewV_ZaiKansetsuhiChohyoOrderExWorkRow()
+		outputChohyoOrderExRow = OutputChohyoOrderExData.V_ZaiKansetsuhiChohyoOrderExWork.NewV_ZaiKansetsuhiChohyoOrderExWorkRow()
 
 		'引数にて設定されたものを除き設定する
 		For Each cl As DataColumn In OutputChohyoOrderExData.V_ZaiKansetsuhiChohyoOrderExWork.Columns
@@ -1073,17 +1073,17 @@ Public Class ZaiPjHaifugakuOutputCreateLogic
 				' Element 0 exists because inyoKamokuNaibuID comes from a row selected out of
 				' the same chohyoOrderEx. Every other output column must exist in that row by
 				' name.
-				bootsuOutputChohyoOrderExRow(cl.ColumnName) = bootsuChohyoOrderExRow(0)(cl.ColumnName)
+				outputChohyoOrderExRow(cl.ColumnName) = chohyoOrderExRow(0)(cl.ColumnName)
 			End If
 		Next
 
-		bootsuOutputChohyoOrderExRow.KansetsuhiNaibuID = kansetsuhiNaibuID
-		bootsuOutputChohyoOrderExRow.ProjectNaibuID = projectNaibuID
-		bootsuOutputChohyoOrderExRow.CombinedFlag = combinedFlag
+		outputChohyoOrderExRow.KansetsuhiNaibuID = kansetsuhiNaibuID
+		outputChohyoOrderExRow.ProjectNaibuID = projectNaibuID
+		outputChohyoOrderExRow.CombinedFlag = combinedFlag
 
 		' LoadDataRow with True adds the row as unchanged. If the table has a primary key
 		' matching an existing row, that row is updated instead.
-		OutputChohyoOrderExData.V_ZaiKansetsuhiChohyoOrderExWork.LoadDataRow(bootsuOutputChohyoOrderExRow.ItemArray, True)
+		OutputChohyoOrderExData.V_ZaiKansetsuhiChohyoOrderExWork.LoadDataRow(outputChohyoOrderExRow.ItemArray, True)
 	End Sub
 #End Region
 
