@@ -334,7 +334,7 @@ Public Class ZaiPjZandakaTangetsuOutputCreateLogic
 
 		Dim dataExists As Boolean
 
-		Dim kasepaKbn As Integer
+		Dim kamokuKbn As Integer
 
 		Dim projectZandakaDataRow() As CZaiProjectGokeiZandakaData.C_ZaiProjectGokeiZandakaRow
 
@@ -369,18 +369,18 @@ Public Class ZaiPjZandakaTangetsuOutputCreateLogic
 
 				'連動項目がある場合は合計をする
 				If linkageChohyoOrderExRow.Length = 1 Then
-					' The definitions were filtered to GyoKbn '0' or '2', so kasepaKbn is
+					' The definitions were filtered to GyoKbn '0' or '2', so kamokuKbn is
 					' always set here.
 					If linkageChohyoOrderExRow(0).GyoKbn.Equals("0") Then
-						kasepaKbn = 0
+						kamokuKbn = 0
 					ElseIf linkageChohyoOrderExRow(0).GyoKbn.Equals("2") Then
-						kasepaKbn = 1
+						kamokuKbn = 1
 					End If
 
 					' KamokuKbn is compared as a string: '0' for an account, '1' for a total.
 					projectZandakaDataRow = CType(ProjectZandakaData.C_ZaiProjectGokeiZandaka.Select _
 						(String.Format("GokeiNaibuID = {0} AND BumonNaibuID = {1} AND KamokuKbn = '{2}'", _
-						 linkageChohyoOrderExRow(0).InyoKamokuNaibuID, bumonNaibuID, kasepaKbn)), CZaiProjectGokeiZandakaData.C_ZaiProjectGokeiZandakaRow())
+						 linkageChohyoOrderExRow(0).InyoKamokuNaibuID, bumonNaibuID, kamokuKbn)), CZaiProjectGokeiZandakaData.C_ZaiProjectGokeiZandakaRow())
 
 					If projectZandakaDataRow.Length <> 0 Then
 						'データが存在する場合、データ作成を行う
