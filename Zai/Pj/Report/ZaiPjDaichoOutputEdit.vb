@@ -51,7 +51,7 @@ Public Class ZaiPjDaichoOutputEdit
         Dim rptData As Zai.Pj.Data.ZaiPjDaichoOutputResultData = DirectCast(info.Customize, Zai.Pj.Data.ZaiPjDaichoOutputResultData)
 
         '決議日で出力するかどうかフラグ
-        Dim OutPutKettujtiZaryoKbn As Boolean = rptData.DenshiChoboShiyoKbn
+        Dim denshiChoboShiyoKbn As Boolean = rptData.DenshiChoboShiyoKbn
 
         '帳票項目制御テーブル:伝票番号申請区分の設定
         Dim DenpyobangoOutputKbn As String
@@ -202,9 +202,9 @@ NEXTPAGE:
                     End If
 
                     '伝票番号または連番出力
-                    report.Visible("lblDenNumber1_c3", Not OutPutKettujtiZaryoKbn)
-                    report.Visible("lblDenNumber2_c3", OutPutKettujtiZaryoKbn)
-                    report.Visible("lblSerialNumber_c3", OutPutKettujtiZaryoKbn)
+                    report.Visible("lblDenNumber1_c3", Not denshiChoboShiyoKbn)
+                    report.Visible("lblDenNumber2_c3", denshiChoboShiyoKbn)
+                    report.Visible("lblSerialNumber_c3", denshiChoboShiyoKbn)
 
                 End If
 
@@ -223,7 +223,7 @@ NEXTPAGE:
                     If rptData.OutputStyleDs.M_ZaiOutputStyle(0).DaichoDenpyoNumberOutputKbn Then
                         ' The column written here must match the label made visible for the
                         ' same flag in the page header.
-                        If OutPutKettujtiZaryoKbn = False Then
+                        If denshiChoboShiyoKbn = False Then
                             report.Text("DenpyoNumber(" & Preview_Kei & ")", .NDenpyoNumber)            '伝票番号
                         Else
                             report.Text("DenpyoNumber2(" & Preview_Kei & ")", .NDenpyoNumber)           '伝票番号2
