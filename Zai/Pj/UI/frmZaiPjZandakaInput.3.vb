@@ -186,21 +186,21 @@ Partial Public Class frmZaiPjZandakaInput
                 cKamokuZandakaData.C_ZaiProjectGokeiZandaka(iRow)("Zandaka" & u) = shtProjectKamokuZandakaTsuki.GetDBValue(New Position(4, iRow))
             End If
 
-            Dim pzzlW As ServiceGateway.ZaiPjZandakaCalcLogicGW = New ServiceGateway.ZaiPjZandakaCalcLogicGW
+            Dim logicGw As ServiceGateway.ZaiPjZandakaCalcLogicGW = New ServiceGateway.ZaiPjZandakaCalcLogicGW
 
             ' Draw pattern 1 turns balances into debit and credit amounts, and pattern 2 turns
             ' amounts into balances with flag "0" (the consecutive-month sheet passes "1"). Any
             ' other pattern skips recalculation but still rewrites the sheet.
             If sheetDrawPattern = 1 Then
                 'イベント制御用のプロパティはここで設定
-                cKamokuZandakaData = pzzlW.ZandakaToHasseiCalc(Me.UserContext,
+                cKamokuZandakaData = logicGw.ZandakaToHasseiCalc(Me.UserContext,
                                                                cKamokuZandakaData,
                                                                uclProjectCode.GetBumonNaibuID,
                                                                gokeiNaibuID, u)
             ElseIf sheetDrawPattern = 2 Then
 
                 'イベント制御用のプロパティはここで設定
-                cKamokuZandakaData = pzzlW.HasseiToZandakaCalc(Me.UserContext,
+                cKamokuZandakaData = logicGw.HasseiToZandakaCalc(Me.UserContext,
                                                                            cKamokuZandakaData,
                                                                            uclProjectCode.GetBumonNaibuID,
                                                                            gokeiNaibuID, u, CStr(0))
@@ -287,7 +287,7 @@ Partial Public Class frmZaiPjZandakaInput
                 tsuki = col - 2
             End If
 
-            Dim pzzlW As ServiceGateway.ZaiPjZandakaCalcLogicGW = New ServiceGateway.ZaiPjZandakaCalcLogicGW
+            Dim logicGw As ServiceGateway.ZaiPjZandakaCalcLogicGW = New ServiceGateway.ZaiPjZandakaCalcLogicGW
 
             Dim w As CZaiProjectGokeiZandakaData.C_ZaiProjectGokeiZandakaRow = cKamokuZandakaData.C_ZaiProjectGokeiZandaka(row)
 
@@ -304,7 +304,7 @@ Partial Public Class frmZaiPjZandakaInput
                     End If
 
                     'イベント制御用のプロパティはここで設定
-                    cKamokuZandakaData = pzzlW.HasseiToZandakaCalc(Me.UserContext, _
+                    cKamokuZandakaData = logicGw.HasseiToZandakaCalc(Me.UserContext, _
                                                                    cKamokuZandakaData, _
                                                                    uclProjectCode.GetBumonNaibuID, _
                                                                    gokeiNaibuID, tsuki, CStr(1))
@@ -317,7 +317,7 @@ Partial Public Class frmZaiPjZandakaInput
                         .Item("Zandaka" & tsuki) = shtProjectKamokuZandakaRengetsu.GetDBValue(New Position(col, row))
                     End If
                     'イベント制御用のプロパティはここで設定
-                    cKamokuZandakaData = pzzlW.ZandakaToHasseiCalc(Me.UserContext,
+                    cKamokuZandakaData = logicGw.ZandakaToHasseiCalc(Me.UserContext,
                                                                            cKamokuZandakaData,
                                                                            uclProjectCode.GetBumonNaibuID, _
                                                                            gokeiNaibuID, tsuki)
