@@ -321,9 +321,9 @@ Partial Public Class frmZaiPjZandakaInput
                 shtProjectKamokuZandakaRengetsu.Redraw = False
 
                 ' 開始月の列設定
-                Dim KirisyuKaishiTuki As Integer = GetTsukisu(lblShiwakeInputKaishiTsuki.Text) + 2
+                Dim kaishiTsukiColumn As Integer = GetTsukisu(lblShiwakeInputKaishiTsuki.Text) + 2
 
-                ' KirisyuKaishiTuki is the value GetTsukisu returns for the start month label
+                ' kaishiTsukiColumn is the value GetTsukisu returns for the start month label
                 ' plus 2, because columns 0 and 1 hold the code and name. If GetTsukisu
                 ' returns 4, it is 6, so Delete clears only columns 2 to 5 and column 15;
                 ' columns 6 to 14 and any column after 15 keep their values.
@@ -338,7 +338,7 @@ Partial Public Class frmZaiPjZandakaInput
                                 ' 科目、科目名の列はクリア対象外
                                 If column <> 0 AndAlso column <> 1 Then
                                     ' 繰越列の場合、起動時点で入力されていた科目残高を削除する
-                                    If column = 15 OrElse column < KirisyuKaishiTuki Then
+                                    If column = 15 OrElse column < kaishiTsukiColumn Then
                                         ' 選択位置のセルをクリア
                                         shtProjectKamokuZandakaRengetsu.Clear(New GrapeCity.Win.ElTabelle.Range(column, rowindex, column, rowindex), GrapeCity.Win.ElTabelle.DataTransferMode.Value)
                                         isModified = True
