@@ -86,7 +86,7 @@ Partial Public Class frmZaiPjZandakaInput
         Dim row As CZaiProjectGokeiZandakaData.C_ZaiProjectGokeiZandakaRow
 
         '製造科目の内部IDを格納する
-        Dim csbIndex As Integer = -1
+        Dim seizoKamokuNaibuID As Integer = -1
 
         '行列色の編集
         Dim rowIndex As Integer
@@ -95,11 +95,11 @@ Partial Public Class frmZaiPjZandakaInput
 
             ' This is a prefix match: the first RangeSeizogenka.Length characters of YosoKbn
             ' must equal RangeSeizogenka, so a YosoKbn shorter than that makes Substring
-            ' throw. When several rows match, csbIndex ends with the last one's GokeiNaibuID.
+            ' throw. When several rows match, seizoKamokuNaibuID ends with the last one's GokeiNaibuID.
             ' If it stays -1, the work-in-progress calculation below is skipped.
             If row.YosoKbn.Substring(0, resultData.RangeSeizogenka.Length).Equals(resultData.RangeSeizogenka) = True Then
                 '製造科目の内部IDを退避
-                csbIndex = row.GokeiNaibuID
+                seizoKamokuNaibuID = row.GokeiNaibuID
             End If
 
             'データの設定
@@ -167,7 +167,7 @@ Partial Public Class frmZaiPjZandakaInput
             End If
         Next
 
-        If csbIndex <> -1 Then
+        If seizoKamokuNaibuID <> -1 Then
             '未成工事支出金の計算
             Dim tsukiIndex As Integer
             ' The month index for the calculation mirrors the loop above: 0 for the opening
@@ -190,7 +190,7 @@ Partial Public Class frmZaiPjZandakaInput
             ' miseiKojiRow, a field set only when a row's YosoKbn equals
             ' MiseiKojiShisyutsukin. If no row matched in this pass, it holds the index from
             ' an earlier draw.
-            MiseiKojiShisyutsukinCalc(csbIndex, tsukiIndex)
+            MiseiKojiShisyutsukinCalc(seizoKamokuNaibuID, tsukiIndex)
 
             '未成工事支出金再取得
             row = cKamokuZandakaData.C_ZaiProjectGokeiZandaka(miseiKojiRow)
@@ -245,7 +245,7 @@ Partial Public Class frmZaiPjZandakaInput
         Dim row As CZaiProjectGokeiZandakaData.C_ZaiProjectGokeiZandakaRow
 
         '製造科目の内部IDを格納する
-        Dim csbIndex As Integer = -1
+        Dim seizoKamokuNaibuID As Integer = -1
 
         '月次残高(期首残高)退避用配列
         ReDim rengetsuKishuZandakaTaihi(cKamokuZandakaData.C_ZaiProjectGokeiZandaka.Count - 1)
@@ -270,10 +270,10 @@ Partial Public Class frmZaiPjZandakaInput
             row = cKamokuZandakaData.C_ZaiProjectGokeiZandaka(rowIndex)
 
             ' Same prefix rule as the single-month sheet: a YosoKbn shorter than
-            ' RangeSeizogenka makes Substring throw, and the last matching row sets csbIndex.
+            ' RangeSeizogenka makes Substring throw, and the last matching row sets seizoKamokuNaibuID.
             If row.YosoKbn.Substring(0, resultData.RangeSeizogenka.Length).Equals(resultData.RangeSeizogenka) = True Then
                 '製造科目の内部IDを退避
-                csbIndex = row.GokeiNaibuID
+                seizoKamokuNaibuID = row.GokeiNaibuID
             End If
 
             'データの設定
@@ -348,9 +348,9 @@ Partial Public Class frmZaiPjZandakaInput
 
         ' The month index is always 0 here, unlike the single-month sheet, which passes the
         ' chosen month.
-        If csbIndex <> -1 Then
+        If seizoKamokuNaibuID <> -1 Then
             '未成工事支出金の計算
-            MiseiKojiShisyutsukinCalc(csbIndex, 0)
+            MiseiKojiShisyutsukinCalc(seizoKamokuNaibuID, 0)
 
             '未成工事支出金再取得
             row = cKamokuZandakaData.C_ZaiProjectGokeiZandaka(miseiKojiRow)
