@@ -114,7 +114,7 @@ Public Class frmZaiPjZandakaOutput
         Dim outData As ZaiPjZandakaTangetsuOutputResultData = Nothing
         ' Nothing converts to 0 for Integer, so if neither radio button is checked the amount unit
         ' stays 0 (yen).
-        Dim kingakutest As Integer = Nothing
+        Dim kingakuTanni As Integer = Nothing
 
         Try
             ' 入力項目の検証
@@ -133,9 +133,9 @@ Public Class frmZaiPjZandakaOutput
             ' 金額単位
             If Me.optKingakuTanni0.Checked Then
                 ' 0 means yen (円) and 1 means thousand yen (千円), matching the radio button texts.
-                kingakutest = 0
+                kingakuTanni = 0
             ElseIf Me.optKingakuTanni1.Checked Then
-                kingakutest = 1
+                kingakuTanni = 1
             End If
 
             ' 月指定を取得
@@ -148,7 +148,7 @@ Public Class frmZaiPjZandakaOutput
             End If
 
             ' データ取得処理
-            outData = New ServiceGateway.ZaiPjZandakaTangetsuOutputCreateLogic().CreateReportData(Me.UserContext, tsukishitei, kingakutest, Me.uclFromProjectCode.Text, Me.uclToProjectCode.Text)
+            outData = New ServiceGateway.ZaiPjZandakaTangetsuOutputCreateLogic().CreateReportData(Me.UserContext, tsukishitei, kingakuTanni, Me.uclFromProjectCode.Text, Me.uclToProjectCode.Text)
 
             ' 処理中画面を閉じる
             Me.CloseProgress()
