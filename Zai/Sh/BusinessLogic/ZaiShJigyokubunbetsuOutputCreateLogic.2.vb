@@ -197,8 +197,8 @@ Partial Public Class ZaiShJigyokubunbetsuOutputCreateLogic
         ' For each account this adds one row per range group (sales 10 to 16, returns 20 to
         ' 26, bad debt 37) and sums the four amounts per category into it. It then appends a
         ' totals row with Kbn 4. Rows go into the passed DataSet's first table, which is also
-        ' the return value. sharp holds the rate label and is never reset per account.
-        Dim sharp As String = String.Empty
+        ' the return value. zeiritsuML holds the rate label and is never reset per account.
+        Dim zeiritsuML As String = String.Empty
         Dim jigyoGokeiRow As DataRow
         Dim shohizeiUchiwakeShukeiRows() As CZaiShohizeiUchiwakeShukeiInfoData.C_ZaiShohizeiUchiwakeShukeiInfoRow
         Dim i As Integer
@@ -245,9 +245,9 @@ Partial Public Class ZaiShJigyokubunbetsuOutputCreateLogic
         Dim KingakuCGokei As Decimal = 0 '追加
         Dim KingakuDGokei As Decimal = 0 '追加
 
-        Dim jigyoGokeiRowSumma As DataRow
-        Dim shohizeiUchiwakeShukeiRowsForSumma As Integer
-        Dim shohizeiUchiwakeShukeiRowsSumma() As CZaiShohizeiUchiwakeShukeiInfoData.C_ZaiShohizeiUchiwakeShukeiInfoRow
+        Dim jigyoGokeiKamokuRow As DataRow
+        Dim shohizeiUchiwakeShukeiRowsMaxIndex As Integer
+        Dim shohizeiUchiwakeShukeiKamokuRows() As CZaiShohizeiUchiwakeShukeiInfoData.C_ZaiShohizeiUchiwakeShukeiInfoRow
 
         '消費税率追加
         Dim ZeiritsuMiddle As String = String.Empty
@@ -258,13 +258,13 @@ Partial Public Class ZaiShJigyokubunbetsuOutputCreateLogic
         shohizeiUchiwakeShukeiRows = CType(shohizeiUchiwakeShukeiData.C_ZaiShohizeiUchiwakeShukeiInfo.Select("", "KamokuCodeChar ASC, KazeiKbn ASC"), CZaiShohizeiUchiwakeShukeiInfoData.C_ZaiShohizeiUchiwakeShukeiInfoRow())
         ' This is -1 when there are no rows. The loop body then never runs, and only the
         ' totals row is added, with zero amounts and empty rate fields.
-        shohizeiUchiwakeShukeiRowsForSumma = shohizeiUchiwakeShukeiRows.Length - 1
+        shohizeiUchiwakeShukeiRowsMaxIndex = shohizeiUchiwakeShukeiRows.Length - 1
 
 
         Dim searchCondition As String = String.Empty
 
         '科目ID別データ
-        For i = 0 To shohizeiUchiwakeShukeiRowsForSumma
+        For i = 0 To shohizeiUchiwakeShukeiRowsMaxIndex
 
             ' The row at i only picks the range group; all rows of that account in the group
             ' are then fetched at once. The lower bound 10 is written inline.
@@ -286,23 +286,23 @@ Partial Public Class ZaiShJigyokubunbetsuOutputCreateLogic
             End If
             ' Sorted by KazeiKbn, so element 0 has the lowest category. Its rate and header
             ' fields label the whole row.
-            shohizeiUchiwakeShukeiRowsSumma = CType(shohizeiUchiwakeShukeiData.C_ZaiShohizeiUchiwakeShukeiInfo.Select(searchCondition, "KazeiKbn ASC"), CZaiShohizeiUchiwakeShukeiInfoData.C_ZaiShohizeiUchiwakeShukeiInfoRow())
+            shohizeiUchiwakeShukeiKamokuRows = CType(shohizeiUchiwakeShukeiData.C_ZaiShohizeiUchiwakeShukeiInfo.Select(searchCondition, "KazeiKbn ASC"), CZaiShohizeiUchiwakeShukeiInfoData.C_ZaiShohizeiUchiwakeShukeiInfoRow())
 
             ' With no match, no row is added and i advances by one only.
-            If 0 < shohizeiUchiwakeShukeiRowsSumma.Length Then
-                ZeiritsuMiddle = shohizeiUchiwakeShukeiRowsSumma(0).ZeiritsuKbn
+            If 0 < shohizeiUchiwakeShukeiKamokuRows.Length Then
+                ZeiritsuMiddle = shohizeiUchiwakeShukeiKamokuRows(0).ZeiritsuKbn
                 '表示する消費税率の判定
                 Select Case ZeiritsuMiddle
                     Case "1"
-                        sharp = "3.0%"
+                        zeiritsuML = "3.0%"
                     Case "2"
-                        sharp = "5.0%"
+                        zeiritsuML = "5.0%"
                     Case "3"
-                        sharp = "8.0%"
+                        zeiritsuML = "8.0%"
                     Case "4"
-                        sharp = "軽8.0%"
+                        zeiritsuML = "軽8.0%"
                     Case "5"
-                        sharp = "10.0%"
+                        zeiritsuML = "10.0%"
                 End Select
 
                 ' Tables(0) of the passed set must have these columns: KamokuCode,
@@ -310,123 +310,123 @@ Partial Public Class ZaiShJigyokubunbetsuOutputCreateLogic
                 ' to 37D and KingakuA to D. DataRow.Item throws ArgumentException on a missing
                 ' column name. A new row's cells start as DBNull unless the column has a
                 ' default.
-                jigyoGokeiRowSumma = jigyoGokeiData.Tables(0).NewRow()
+                jigyoGokeiKamokuRow = jigyoGokeiData.Tables(0).NewRow()
 
-                jigyoGokeiRowSumma.Item("KamokuCode") = shohizeiUchiwakeShukeiRowsSumma(0).KamokuCode
-                jigyoGokeiRowSumma.Item("KamokuNaibuID") = shohizeiUchiwakeShukeiRowsSumma(0).KamokuNaibuID
-                jigyoGokeiRowSumma.Item("HyojiName") = shohizeiUchiwakeShukeiRowsSumma(0).HyojiName
-                jigyoGokeiRowSumma.Item("KazeiKbn") = shohizeiUchiwakeShukeiRowsSumma(0).KazeiKbn
-                jigyoGokeiRowSumma.Item("Zeiritsu") = sharp
-                jigyoGokeiRowSumma.Item("ZeiritsuKbn") = ZeiritsuMiddle
+                jigyoGokeiKamokuRow.Item("KamokuCode") = shohizeiUchiwakeShukeiKamokuRows(0).KamokuCode
+                jigyoGokeiKamokuRow.Item("KamokuNaibuID") = shohizeiUchiwakeShukeiKamokuRows(0).KamokuNaibuID
+                jigyoGokeiKamokuRow.Item("HyojiName") = shohizeiUchiwakeShukeiKamokuRows(0).HyojiName
+                jigyoGokeiKamokuRow.Item("KazeiKbn") = shohizeiUchiwakeShukeiKamokuRows(0).KazeiKbn
+                jigyoGokeiKamokuRow.Item("Zeiritsu") = zeiritsuML
+                jigyoGokeiKamokuRow.Item("ZeiritsuKbn") = ZeiritsuMiddle
                 ' Kbn 1 is sales, 2 is returns and 3 is bad debt; the totals row uses 4.
-                jigyoGokeiRowSumma.Item("Kbn") = kbn
+                jigyoGokeiKamokuRow.Item("Kbn") = kbn
 
                 ' All rows here come from one range, so paired codes such as 11 and 21 never
                 ' appear together and the shared column set is unambiguous. Suffixes A to D
                 ' take ZeinukiTorihikiKingaku, ZeinukiTorihikiShohizei, ZeikomiTorihikiKingaku
                 ' and ZeikomiTorihikiFurikaeShohizei, in that order.
-                For j As Integer = 0 To shohizeiUchiwakeShukeiRowsSumma.Length - 1
+                For j As Integer = 0 To shohizeiUchiwakeShukeiKamokuRows.Length - 1
 
-                    Select Case shohizeiUchiwakeShukeiRowsSumma(j).KazeiKbn
+                    Select Case shohizeiUchiwakeShukeiKamokuRows(j).KazeiKbn
                         ' Totals for categories 10 and 20 go to vKingaku*Gokei rather than to
                         ' a kazeiKbn10 set.
                         Case 10, 20
-                            jigyoGokeiRowSumma.Item("KazeiKbn10A") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn10A")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiKingaku
-                            jigyoGokeiRowSumma.Item("KazeiKbn10B") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn10B")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiShohizei
-                            jigyoGokeiRowSumma.Item("KazeiKbn10C") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn10C")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiKingaku
-                            jigyoGokeiRowSumma.Item("KazeiKbn10D") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn10D")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiFurikaeShohizei
-                            vKingakuAGokei = vKingakuAGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiKingaku
-                            vKingakuBGokei = vKingakuBGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiShohizei
-                            vKingakuCGokei = vKingakuCGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiKingaku
-                            vKingakuDGokei = vKingakuDGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiFurikaeShohizei
+                            jigyoGokeiKamokuRow.Item("KazeiKbn10A") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn10A")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiKingaku
+                            jigyoGokeiKamokuRow.Item("KazeiKbn10B") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn10B")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiShohizei
+                            jigyoGokeiKamokuRow.Item("KazeiKbn10C") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn10C")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiKingaku
+                            jigyoGokeiKamokuRow.Item("KazeiKbn10D") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn10D")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiFurikaeShohizei
+                            vKingakuAGokei = vKingakuAGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiKingaku
+                            vKingakuBGokei = vKingakuBGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiShohizei
+                            vKingakuCGokei = vKingakuCGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiKingaku
+                            vKingakuDGokei = vKingakuDGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiFurikaeShohizei
                         Case 11, 21
-                            jigyoGokeiRowSumma.Item("KazeiKbn11A") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn11A")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiKingaku
-                            jigyoGokeiRowSumma.Item("KazeiKbn11B") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn11B")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiShohizei
-                            jigyoGokeiRowSumma.Item("KazeiKbn11C") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn11C")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiKingaku
-                            jigyoGokeiRowSumma.Item("KazeiKbn11D") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn11D")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiFurikaeShohizei
-                            kazeiKbn11AGokei = kazeiKbn11AGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiKingaku
-                            kazeiKbn11BGokei = kazeiKbn11BGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiShohizei
-                            kazeiKbn11CGokei = kazeiKbn11CGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiKingaku
-                            kazeiKbn11DGokei = kazeiKbn11DGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiFurikaeShohizei
+                            jigyoGokeiKamokuRow.Item("KazeiKbn11A") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn11A")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiKingaku
+                            jigyoGokeiKamokuRow.Item("KazeiKbn11B") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn11B")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiShohizei
+                            jigyoGokeiKamokuRow.Item("KazeiKbn11C") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn11C")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiKingaku
+                            jigyoGokeiKamokuRow.Item("KazeiKbn11D") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn11D")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiFurikaeShohizei
+                            kazeiKbn11AGokei = kazeiKbn11AGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiKingaku
+                            kazeiKbn11BGokei = kazeiKbn11BGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiShohizei
+                            kazeiKbn11CGokei = kazeiKbn11CGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiKingaku
+                            kazeiKbn11DGokei = kazeiKbn11DGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiFurikaeShohizei
                         Case 12, 22
-                            jigyoGokeiRowSumma.Item("KazeiKbn12A") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn12A")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiKingaku
-                            jigyoGokeiRowSumma.Item("KazeiKbn12B") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn12B")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiShohizei
-                            jigyoGokeiRowSumma.Item("KazeiKbn12C") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn12C")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiKingaku
-                            jigyoGokeiRowSumma.Item("KazeiKbn12D") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn12D")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiFurikaeShohizei
-                            kazeiKbn12AGokei = kazeiKbn12AGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiKingaku
-                            kazeiKbn12BGokei = kazeiKbn12BGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiShohizei
-                            kazeiKbn12CGokei = kazeiKbn12CGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiKingaku
-                            kazeiKbn12DGokei = kazeiKbn12DGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiFurikaeShohizei
+                            jigyoGokeiKamokuRow.Item("KazeiKbn12A") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn12A")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiKingaku
+                            jigyoGokeiKamokuRow.Item("KazeiKbn12B") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn12B")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiShohizei
+                            jigyoGokeiKamokuRow.Item("KazeiKbn12C") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn12C")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiKingaku
+                            jigyoGokeiKamokuRow.Item("KazeiKbn12D") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn12D")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiFurikaeShohizei
+                            kazeiKbn12AGokei = kazeiKbn12AGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiKingaku
+                            kazeiKbn12BGokei = kazeiKbn12BGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiShohizei
+                            kazeiKbn12CGokei = kazeiKbn12CGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiKingaku
+                            kazeiKbn12DGokei = kazeiKbn12DGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiFurikaeShohizei
                         Case 13, 23
-                            jigyoGokeiRowSumma.Item("KazeiKbn13A") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn13A")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiKingaku
-                            jigyoGokeiRowSumma.Item("KazeiKbn13B") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn13B")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiShohizei
-                            jigyoGokeiRowSumma.Item("KazeiKbn13C") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn13C")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiKingaku
-                            jigyoGokeiRowSumma.Item("KazeiKbn13D") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn13D")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiFurikaeShohizei
-                            kazeiKbn13AGokei = kazeiKbn13AGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiKingaku
-                            kazeiKbn13BGokei = kazeiKbn13BGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiShohizei
-                            kazeiKbn13CGokei = kazeiKbn13CGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiKingaku
-                            kazeiKbn13DGokei = kazeiKbn13DGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiFurikaeShohizei
+                            jigyoGokeiKamokuRow.Item("KazeiKbn13A") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn13A")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiKingaku
+                            jigyoGokeiKamokuRow.Item("KazeiKbn13B") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn13B")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiShohizei
+                            jigyoGokeiKamokuRow.Item("KazeiKbn13C") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn13C")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiKingaku
+                            jigyoGokeiKamokuRow.Item("KazeiKbn13D") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn13D")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiFurikaeShohizei
+                            kazeiKbn13AGokei = kazeiKbn13AGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiKingaku
+                            kazeiKbn13BGokei = kazeiKbn13BGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiShohizei
+                            kazeiKbn13CGokei = kazeiKbn13CGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiKingaku
+                            kazeiKbn13DGokei = kazeiKbn13DGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiFurikaeShohizei
                         Case 14, 24
-                            jigyoGokeiRowSumma.Item("KazeiKbn14A") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn14A")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiKingaku
-                            jigyoGokeiRowSumma.Item("KazeiKbn14B") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn14B")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiShohizei
-                            jigyoGokeiRowSumma.Item("KazeiKbn14C") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn14C")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiKingaku
-                            jigyoGokeiRowSumma.Item("KazeiKbn14D") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn14D")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiFurikaeShohizei
-                            kazeiKbn14AGokei = kazeiKbn14AGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiKingaku
-                            kazeiKbn14BGokei = kazeiKbn14BGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiShohizei
-                            kazeiKbn14CGokei = kazeiKbn14CGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiKingaku
-                            kazeiKbn14DGokei = kazeiKbn14DGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiFurikaeShohizei
+                            jigyoGokeiKamokuRow.Item("KazeiKbn14A") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn14A")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiKingaku
+                            jigyoGokeiKamokuRow.Item("KazeiKbn14B") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn14B")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiShohizei
+                            jigyoGokeiKamokuRow.Item("KazeiKbn14C") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn14C")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiKingaku
+                            jigyoGokeiKamokuRow.Item("KazeiKbn14D") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn14D")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiFurikaeShohizei
+                            kazeiKbn14AGokei = kazeiKbn14AGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiKingaku
+                            kazeiKbn14BGokei = kazeiKbn14BGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiShohizei
+                            kazeiKbn14CGokei = kazeiKbn14CGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiKingaku
+                            kazeiKbn14DGokei = kazeiKbn14DGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiFurikaeShohizei
                         Case 15, 25
-                            jigyoGokeiRowSumma.Item("KazeiKbn15A") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn15A")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiKingaku
-                            jigyoGokeiRowSumma.Item("KazeiKbn15B") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn15B")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiShohizei
-                            jigyoGokeiRowSumma.Item("KazeiKbn15C") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn15C")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiKingaku
-                            jigyoGokeiRowSumma.Item("KazeiKbn15D") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn15D")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiFurikaeShohizei
-                            kazeiKbn15AGokei = kazeiKbn15AGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiKingaku
-                            kazeiKbn15BGokei = kazeiKbn15BGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiShohizei
-                            kazeiKbn15CGokei = kazeiKbn15CGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiKingaku
-                            kazeiKbn15DGokei = kazeiKbn15DGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiFurikaeShohizei
+                            jigyoGokeiKamokuRow.Item("KazeiKbn15A") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn15A")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiKingaku
+                            jigyoGokeiKamokuRow.Item("KazeiKbn15B") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn15B")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiShohizei
+                            jigyoGokeiKamokuRow.Item("KazeiKbn15C") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn15C")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiKingaku
+                            jigyoGokeiKamokuRow.Item("KazeiKbn15D") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn15D")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiFurikaeShohizei
+                            kazeiKbn15AGokei = kazeiKbn15AGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiKingaku
+                            kazeiKbn15BGokei = kazeiKbn15BGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiShohizei
+                            kazeiKbn15CGokei = kazeiKbn15CGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiKingaku
+                            kazeiKbn15DGokei = kazeiKbn15DGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiFurikaeShohizei
                         Case 16, 26
-                            jigyoGokeiRowSumma.Item("KazeiKbn16A") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn16A")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiKingaku
-                            jigyoGokeiRowSumma.Item("KazeiKbn16B") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn16B")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiShohizei
-                            jigyoGokeiRowSumma.Item("KazeiKbn16C") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn16C")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiKingaku
-                            jigyoGokeiRowSumma.Item("KazeiKbn16D") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn16D")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiFurikaeShohizei
-                            kazeiKbn16AGokei = kazeiKbn16AGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiKingaku
-                            kazeiKbn16BGokei = kazeiKbn16BGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiShohizei
-                            kazeiKbn16CGokei = kazeiKbn16CGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiKingaku
-                            kazeiKbn16DGokei = kazeiKbn16DGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiFurikaeShohizei
+                            jigyoGokeiKamokuRow.Item("KazeiKbn16A") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn16A")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiKingaku
+                            jigyoGokeiKamokuRow.Item("KazeiKbn16B") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn16B")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiShohizei
+                            jigyoGokeiKamokuRow.Item("KazeiKbn16C") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn16C")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiKingaku
+                            jigyoGokeiKamokuRow.Item("KazeiKbn16D") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn16D")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiFurikaeShohizei
+                            kazeiKbn16AGokei = kazeiKbn16AGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiKingaku
+                            kazeiKbn16BGokei = kazeiKbn16BGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiShohizei
+                            kazeiKbn16CGokei = kazeiKbn16CGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiKingaku
+                            kazeiKbn16DGokei = kazeiKbn16DGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiFurikaeShohizei
                         ' Reached only from the bad-debt group, since no range group contains
                         ' 37.
                         Case KazeiKubunKashidaore
-                            jigyoGokeiRowSumma.Item("KazeiKbn37A") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn37A")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiKingaku
-                            jigyoGokeiRowSumma.Item("KazeiKbn37B") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn37B")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiShohizei
-                            jigyoGokeiRowSumma.Item("KazeiKbn37C") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn37C")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiKingaku
-                            jigyoGokeiRowSumma.Item("KazeiKbn37D") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KazeiKbn37D")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiFurikaeShohizei
-                            kazeiKbn37AGokei = kazeiKbn37AGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiKingaku
-                            kazeiKbn37BGokei = kazeiKbn37BGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiShohizei
-                            kazeiKbn37CGokei = kazeiKbn37CGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiKingaku
-                            kazeiKbn37DGokei = kazeiKbn37DGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiFurikaeShohizei
+                            jigyoGokeiKamokuRow.Item("KazeiKbn37A") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn37A")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiKingaku
+                            jigyoGokeiKamokuRow.Item("KazeiKbn37B") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn37B")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiShohizei
+                            jigyoGokeiKamokuRow.Item("KazeiKbn37C") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn37C")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiKingaku
+                            jigyoGokeiKamokuRow.Item("KazeiKbn37D") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KazeiKbn37D")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiFurikaeShohizei
+                            kazeiKbn37AGokei = kazeiKbn37AGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiKingaku
+                            kazeiKbn37BGokei = kazeiKbn37BGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiShohizei
+                            kazeiKbn37CGokei = kazeiKbn37CGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiKingaku
+                            kazeiKbn37DGokei = kazeiKbn37DGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiFurikaeShohizei
 
                     End Select
                     ' This runs for every matched row, whatever its category, so KingakuA to D
                     ' hold the row's total over all its categories. Example: rows with
                     ' category 11 and A=1000 and category 13 and A=500 give KazeiKbn11A=1000,
                     ' KazeiKbn13A=500 and KingakuA=1500.
-                    jigyoGokeiRowSumma.Item("KingakuA") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KingakuA")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiKingaku
-                    jigyoGokeiRowSumma.Item("KingakuB") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KingakuB")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiShohizei
-                    jigyoGokeiRowSumma.Item("KingakuC") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KingakuC")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiKingaku
-                    jigyoGokeiRowSumma.Item("KingakuD") = NullReplace.NDec(jigyoGokeiRowSumma.Item("KingakuD")) + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiFurikaeShohizei
-                    KingakuAGokei = KingakuAGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiKingaku '追加
-                    KingakuBGokei = KingakuBGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeinukiTorihikiShohizei '追加
-                    KingakuCGokei = KingakuCGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiKingaku '追加
-                    KingakuDGokei = KingakuDGokei + shohizeiUchiwakeShukeiRowsSumma(j).ZeikomiTorihikiFurikaeShohizei '追加
+                    jigyoGokeiKamokuRow.Item("KingakuA") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KingakuA")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiKingaku
+                    jigyoGokeiKamokuRow.Item("KingakuB") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KingakuB")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiShohizei
+                    jigyoGokeiKamokuRow.Item("KingakuC") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KingakuC")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiKingaku
+                    jigyoGokeiKamokuRow.Item("KingakuD") = NullReplace.NDec(jigyoGokeiKamokuRow.Item("KingakuD")) + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiFurikaeShohizei
+                    KingakuAGokei = KingakuAGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiKingaku '追加
+                    KingakuBGokei = KingakuBGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeinukiTorihikiShohizei '追加
+                    KingakuCGokei = KingakuCGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiKingaku '追加
+                    KingakuDGokei = KingakuDGokei + shohizeiUchiwakeShukeiKamokuRows(j).ZeikomiTorihikiFurikaeShohizei '追加
                 Next
 
                 ' The row is added only after all its matched rows are summed.
-                jigyoGokeiData.Tables(0).Rows.Add(jigyoGokeiRowSumma)
+                jigyoGokeiData.Tables(0).Rows.Add(jigyoGokeiKamokuRow)
 
                 ' Skips the rows just summed; together with Next's own step, the loop resumes
                 ' right after them. Example: at i=3 with 4 matched rows, i becomes 6 and the
                 ' next pass reads row 7.
-                i = i + (shohizeiUchiwakeShukeiRowsSumma.Length - 1)
+                i = i + (shohizeiUchiwakeShukeiKamokuRows.Length - 1)
 
             End If
 
@@ -438,7 +438,7 @@ Partial Public Class ZaiShJigyokubunbetsuOutputCreateLogic
 
         jigyoGokeiRow.Item("Kbn") = 4
         ' Zeiritsu and ZeiritsuKbn are whatever the last summed account left, not a total.
-        jigyoGokeiRow.Item("Zeiritsu") = sharp
+        jigyoGokeiRow.Item("Zeiritsu") = zeiritsuML
         jigyoGokeiRow.Item("ZeiritsuKbn") = ZeiritsuMiddle
         jigyoGokeiRow.Item("KingakuA") = KingakuAGokei
         jigyoGokeiRow.Item("KingakuB") = KingakuBGokei
