@@ -58,7 +58,7 @@ Partial Public Class ZaiShJigyokubunbetsuOutputCreateLogic
         '売上対価の返還等に係る消費税額
         Dim TaishoShohizeigakuGokei As Decimal = Decimal.Zero
         Dim Kasidaore As Decimal = Decimal.Zero '貸倒れに係る消費税額
-        Dim Zaiteikoza As Decimal = Decimal.Zero '合計額
+        Dim GokeiGaku As Decimal = Decimal.Zero '合計額
 
         '消費税計算方式区分による計算方法の判定
         Dim UriageWarimodoshiHantei As Boolean = False
@@ -488,11 +488,11 @@ Partial Public Class ZaiShJigyokubunbetsuOutputCreateLogic
             jigyoGokei1DataRow.Item("HenkanTaika") = TaishoShohizeigakuGokei
 
             '合計額（課税標準額に対する消費税額＋貸倒れに係る消費税額－返還等対価に係る消費税額）
-            Zaiteikoza = CDec(jigyoGokei1DataRow.Item("KazeiHyojun")) + CDec(jigyoGokei1DataRow.Item("Kashidaore")) - CDec(jigyoGokei1DataRow.Item("HenkanTaika"))
+            GokeiGaku = CDec(jigyoGokei1DataRow.Item("KazeiHyojun")) + CDec(jigyoGokei1DataRow.Item("Kashidaore")) - CDec(jigyoGokei1DataRow.Item("HenkanTaika"))
             ' The stored total never goes below zero. The D-column test below uses the
             ' unclamped sum instead.
-            If Zaiteikoza < 0 Then Zaiteikoza = 0
-            jigyoGokei1DataRow.Item("Gokei") = Zaiteikoza
+            If GokeiGaku < 0 Then GokeiGaku = 0
+            jigyoGokei1DataRow.Item("Gokei") = GokeiGaku
 
             'D列の発生判定
             If Kasidaore <> 0 Then
