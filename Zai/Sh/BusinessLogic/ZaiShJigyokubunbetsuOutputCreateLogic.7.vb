@@ -378,13 +378,13 @@ Partial Public Class ZaiShJigyokubunbetsuOutputCreateLogic
             Dim supIdx As Integer = 0
             Dim iGokei As Decimal = 0
             Dim iKazeiUriageGokei As Decimal = 0
-            For kun As Integer = 1 To 2
-                If kun = 2 Then
+            For shukeiTani As Integer = 1 To 2
+                If shukeiTani = 2 Then
                     ident = 5
                 Else
                     ident = 0
                 End If
-                Dim drSecond() As DataRow = jigyoGokei1Data.Tables(0).Select(String.Format("RenBan = {0}", kun), "ZeiritsuKbn DESC")
+                Dim drSecond() As DataRow = jigyoGokei1Data.Tables(0).Select(String.Format("RenBan = {0}", shukeiTani), "ZeiritsuKbn DESC")
                 If 0 < drSecond.Length Then
                     ' The new row stays detached until Rows.Add below, so it is not counted in
                     ' its own sums.
@@ -409,7 +409,7 @@ Partial Public Class ZaiShJigyokubunbetsuOutputCreateLogic
                     dKashidaoreGoukeiSecond = 0
                     dWkHenkanTaikaGoukei = 0
                     dUriageZeiagkuOne = 0
-                    drNewSecond("RenBan") = kun
+                    drNewSecond("RenBan") = shukeiTani
                     drNewSecond("ZeiritsuKbn") = "0"
                     drNewSecond("UchiwakeTitle") = "合　計"
                     drNewSecond("Zeiritsu1") = DBNull.Value
@@ -485,7 +485,7 @@ Partial Public Class ZaiShJigyokubunbetsuOutputCreateLogic
                         drNewSecond(String.Format("HenkanTaikaZeinuki{0}", iIdx)) = dHenkanTaikaZeinukiSecond(iIdx - 1)
                         drNewSecond(String.Format("HenkanZeigakuNuki{0}", iIdx)) = dHenkanZeigakuNukiSecond(iIdx - 1)
                         drNewSecond(String.Format("HenkanZeigakuKomi{0}", iIdx)) = dHenkanZeigakuKomiSecond(iIdx - 1)
-                        If kun = 1 AndAlso iIdx = 1 Then
+                        If shukeiTani = 1 AndAlso iIdx = 1 Then
                             drNewSecond("Shohizei1") = dShohizeiSecond(0)
                         Else
                             drNewSecond(String.Format("Shohizei{0}", iIdx)) = dShohizeiSecond(iIdx - 1)
@@ -604,13 +604,13 @@ Partial Public Class ZaiShJigyokubunbetsuOutputCreateLogic
             '値がマイナスなら0にする処理。
             Dim ident As Integer = 0
             Dim reCalcNo As Integer = 0
-            For kun As Integer = 1 To 2 ' 売上集計、返還集計のループ
-                If kun = 2 Then ' 売上と返還で列の位置が変わるため
+            For shukeiTani As Integer = 1 To 2 ' 売上集計、返還集計のループ
+                If shukeiTani = 2 Then ' 売上と返還で列の位置が変わるため
                     ident = 5
                 Else
                     ident = 0
                 End If
-                Dim drName As DataRow() = jigyoGokei1Data.Tables(0).Select(String.Format("RenBan = {0}", kun))
+                Dim drName As DataRow() = jigyoGokei1Data.Tables(0).Select(String.Format("RenBan = {0}", shukeiTani))
                 ' Walks every row of the table and sets negative Shohizei1–5 values to 0 for
                 ' slots that fall inside headNum.
                 For Each drSecond As DataRow In jigyoGokei1Data.Tables(0).Rows
@@ -625,15 +625,15 @@ Partial Public Class ZaiShJigyokubunbetsuOutputCreateLogic
                         End If
                     Next siteiIdx
                 Next
-            Next kun
+            Next shukeiTani
         End If
 
         '④～⑦行の集計
         Dim vKinkaGk As Decimal = 0
         Dim kesanB As Decimal = 0
         Dim kesanC As Decimal = 0
-        Dim supFusoku As Integer = 0
-        Dim foot As Integer = 0
+        Dim jigyoFrom As Integer = 0
+        Dim jigyoTo As Integer = 0
         Dim dKesanCaliculate As Decimal() = KesanCalcC(headNum, jigyoGokei1Data, isFukusuZeiritsu)
         Dim kesanGok As Decimal = 0
         Dim kesanFus As Decimal = 0
@@ -717,28 +717,28 @@ Partial Public Class ZaiShJigyokubunbetsuOutputCreateLogic
                 End Select
             ElseIf iLoop = 3 Then
                 ' Index 1 and index 2 of KesanCalcC's result are used as category numbers. A
-                ' supFusoku of 0 means no pair applies, which leaves both amounts at 0 and the
+                ' jigyoFrom of 0 means no pair applies, which leaves both amounts at 0 and the
                 ' label empty.
-                supFusoku = CInt(dKesanCaliculate(1))
-                foot = CInt(dKesanCaliculate(2))
-                If supFusoku <> 0 Then
+                jigyoFrom = CInt(dKesanCaliculate(1))
+                jigyoTo = CInt(dKesanCaliculate(2))
+                If jigyoFrom <> 0 Then
                     If isFukusuZeiritsu AndAlso isDRetsuHantei = True Then
                         If dUriageToukei <= 0 Then
                             kesanFus = 0
                         Else
-                            ' This is the two-category amount. Category supFusoku is valued at
-                            ' its own rate and the rest of the total at foot's rate, then the
+                            ' This is the two-category amount. Category jigyoFrom is valued at
+                            ' its own rate and the rest of the total at jigyoTo's rate, then the
                             ' sum is scaled by dUriageGokei / dUriageToukei. For example, a
-                            ' total of 1,000,000 with category 1 at 600,000 and foot 2 gives
+                            ' total of 1,000,000 with category 1 at 600,000 and jigyoTo 2 gives
                             ' 600,000 × 9/10 + 400,000 × 8/10 = 860,000, scaled by 1 when both
-                            ' totals are equal. supFusoku must be a key added to the
+                            ' totals are equal. jigyoFrom must be a key added to the
                             ' dictionaries above, or the lookup throws.
-                            kesanFus = KirisuteYen(dUriageGokei * (KirisuteYen(dKazeiUriageGokei(supFusoku) * (CDec(10 - supFusoku) / 10)) + KirisuteYen((dUriageToukei - dKazeiUriageGokei(supFusoku)) * (CDec(10 - foot) / 10))) / dUriageToukei)
+                            kesanFus = KirisuteYen(dUriageGokei * (KirisuteYen(dKazeiUriageGokei(jigyoFrom) * (CDec(10 - jigyoFrom) / 10)) + KirisuteYen((dUriageToukei - dKazeiUriageGokei(jigyoFrom)) * (CDec(10 - jigyoTo) / 10))) / dUriageToukei)
                         End If
                         If dHenkanToukei <= 0 Then
                             kesanGok = 0
                         Else
-                            kesanGok = KirisuteYen(dHenkanGokei * (KirisuteYen(dShohizeiGoukei(supFusoku) * (CDec(10 - supFusoku) / 10)) + KirisuteYen((dHenkanToukei - dShohizeiGoukei(supFusoku)) * (CDec(10 - foot) / 10))) / dHenkanToukei)
+                            kesanGok = KirisuteYen(dHenkanGokei * (KirisuteYen(dShohizeiGoukei(jigyoFrom) * (CDec(10 - jigyoFrom) / 10)) + KirisuteYen((dHenkanToukei - dShohizeiGoukei(jigyoFrom)) * (CDec(10 - jigyoTo) / 10))) / dHenkanToukei)
                         End If
                     Else
                         kesanFus = NDec(drGyo("KojoShiireGaku3Per")) + NDec(drGyo("KojoShiireGaku4Per")) +
@@ -747,7 +747,7 @@ Partial Public Class ZaiShJigyokubunbetsuOutputCreateLogic
                         kesanGok = NDec(drGyo("KojoShiireGaku3Per")) + NDec(drGyo("KojoShiireGaku4Per")) +
                                    NDec(drGyo("KojoShiireGaku63Per"))
                     End If
-                    drGyo("TekiyoGokei") = String.Format("第{0}種,第{1}種事業が75%以上", supFusoku, foot)
+                    drGyo("TekiyoGokei") = String.Format("第{0}種,第{1}種事業が75%以上", jigyoFrom, jigyoTo)
                 Else
                     drGyo("TekiyoGokei") = String.Empty
                 End If
@@ -775,7 +775,7 @@ Partial Public Class ZaiShJigyokubunbetsuOutputCreateLogic
 
         Dim kazeiUriageHantan As Decimal = 0
         Dim kazeiHeikin As Decimal = 0
-        Dim kesanSaikoMaisort As Decimal = 0
+        Dim kesanSaikoMai As Decimal = 0
         Dim hantanKazeiUriageGoukei As Decimal = 0
         Dim kojoShiireGakuGoukei As Decimal = 0
         Dim kojoShiireGokei As Decimal = 0
@@ -799,14 +799,14 @@ Partial Public Class ZaiShJigyokubunbetsuOutputCreateLogic
             drJigyoGokei2 = jigyoGokei2Data.Tables(0).Rows(index)
             kazeiUriageHantan = NDec(drJigyoGokei2("KojoShiireGaku78Per"))
             kazeiHeikin = NDec(drJigyoGokei2("KojoShiireGaku624Per"))
-            kesanSaikoMaisort = NDec(drJigyoGokei2("KojoShiireGaku63Per"))
+            kesanSaikoMai = NDec(drJigyoGokei2("KojoShiireGaku63Per"))
             hantanKazeiUriageGoukei = NDec(drJigyoGokei2("KojoShiireGaku4Per"))
             kojoShiireGakuGoukei = NDec(drJigyoGokei2("KojoShiireGaku3Per"))
             kojoShiireGokei = NDec(drJigyoGokei2("KojoShiireGakuGokei"))
 
             tekiyo = False
             If index > 0 Then
-                If kazeiUriageHantan = 0 AndAlso kazeiHeikin = 0 AndAlso kesanSaikoMaisort = 0 AndAlso hantanKazeiUriageGoukei = 0 AndAlso kojoShiireGakuGoukei = 0 Then
+                If kazeiUriageHantan = 0 AndAlso kazeiHeikin = 0 AndAlso kesanSaikoMai = 0 AndAlso hantanKazeiUriageGoukei = 0 AndAlso kojoShiireGakuGoukei = 0 Then
                     jigyoGokei2Data.Tables(0).Rows.Remove(drJigyoGokei2)
                     tekiyo = True
                 End If
