@@ -425,7 +425,7 @@ Partial Public Class ZaiShJigyokubunbetsuOutputCreateLogic
         If 0 < outputMeisaiDs.Tables(0).Rows.Count Then
 
             ' 同一事業が複数存在するか否か
-            Dim tagezyogyo As Boolean = False
+            Dim isFukusuZeiritsu As Boolean = False
 
             ' 多事業ありカウント
             Dim shubetsuCount As Integer = 0
@@ -440,7 +440,7 @@ Partial Public Class ZaiShJigyokubunbetsuOutputCreateLogic
             ' The flag becomes true when more than one tax rate produced detail rows. A single
             ' rate with many rows still leaves it false.
             If 1 < shubetsuCount Then
-                tagezyogyo = True
+                isFukusuZeiritsu = True
             End If
 
             Dim removeIndex As Integer
@@ -501,7 +501,7 @@ Partial Public Class ZaiShJigyokubunbetsuOutputCreateLogic
             jigyoMeisaiDs.Tables(0).AcceptChanges()
 
             ' 合計計算
-            CalculateGokei(headNum, gokei1Ds, gokei2Ds, tagezyogyo, m_JigyoShohizeiGokei)
+            CalculateGokei(headNum, gokei1Ds, gokei2Ds, isFukusuZeiritsu, m_JigyoShohizeiGokei)
 
         End If
 
