@@ -17,12 +17,12 @@ Partial Public Class ZaiShKeisanHohoBetsuOutputCreateLogic
         ' array needs at least two rows and columns 0 to 19.
         Dim k As Integer = 1
 
-        Dim wkDjo As DataRow
+        Dim wkShinkokusho As DataRow
         Dim wkFhyo21 As DataRow
         Dim wkFhyo22 As DataRow
 
         ' Each of these tables must contain at least one row.
-        wkDjo = shohizeiCalcInfoData.Shz10PerShinkokushoIppanDs.Tables(TableName10PerShinkokushoIppan).Rows(0)
+        wkShinkokusho = shohizeiCalcInfoData.Shz10PerShinkokushoIppanDs.Tables(TableName10PerShinkokushoIppan).Rows(0)
         wkFhyo21 = shohizeiCalcInfoData.Shz10PerFuhyo21Ds.Tables(TableName10PerFhyo21Ippan).Rows(0)
         wkFhyo22 = shohizeiCalcInfoData.Shz10PerFuhyo22Ds.Tables(TableName10PerFhyo22Ippan).Rows(0)
 
@@ -55,9 +55,9 @@ Partial Public Class ZaiShKeisanHohoBetsuOutputCreateLogic
         ' String.Equals(Object) is true only when the column holds the string "1". DBNull, a
         ' number or any other text takes the Else branch and recomputes every rate category from
         ' the vouchers.
-        If "1".Equals(wkDjo.Item("KoujoZeigakuCalc")) Then
+        If "1".Equals(wkShinkokusho.Item("KoujoZeigakuCalc")) Then
             '***** 上部集約から計算
-            calcKekkaList(k, 9) = NDec(wkDjo.Item("IppanKingaku4"))             '控除対象仕入税額
+            calcKekkaList(k, 9) = NDec(wkShinkokusho.Item("IppanKingaku4"))             '控除対象仕入税額
             zeiritsuKbnList.Item("1") = NDec(wkFhyo22.Item("Fhyo2_2Kingaku23A")) - NDec(wkFhyo22.Item("Fhyo2_2Kingaku24A"))
             zeiritsuKbnList.Item("2") = NDec(wkFhyo22.Item("Fhyo2_2Kingaku23B")) - NDec(wkFhyo22.Item("Fhyo2_2Kingaku24B"))
             zeiritsuKbnList.Item("3") = NDec(wkFhyo22.Item("Fhyo2_2Kingaku23C")) - NDec(wkFhyo22.Item("Fhyo2_2Kingaku24C"))
@@ -245,25 +245,25 @@ Partial Public Class ZaiShKeisanHohoBetsuOutputCreateLogic
                     tokuteiKyotsuShiireZeigaku = 0D
                 End If
 
-                Dim isMeintenanceTsumitateKin As Decimal                                        '控除対象仕入税額
+                Dim kojoTaishoShiireZeigaku As Decimal                                        '控除対象仕入税額
 
                 ' Zero selects the taxable-sales ratio; any other value is read as a percent, so
                 ' 90 becomes 0.9. Only the prorated share is truncated: 12,345 at 0.9 gives
                 ' 11,110.5, kept as 11,110.
                 If komonsakiInfoDs.M_CmmKomonsakiInfo(0).JunzuruWariai = 0 Then
                     '***** 課税売上割合で按分
-                    isMeintenanceTsumitateKin = uriageshiireIppanKyotsu + tokuteiKazeiShiireZeigaku + RoundDown((henkanIppanKyotsu + tokuteiKyotsuShiireZeigaku) * kazeiUriageWariai, 0)
+                    kojoTaishoShiireZeigaku = uriageshiireIppanKyotsu + tokuteiKazeiShiireZeigaku + RoundDown((henkanIppanKyotsu + tokuteiKyotsuShiireZeigaku) * kazeiUriageWariai, 0)
 
                 Else
                     '***** 課税売上割合に準ずる割合で按分
-                    isMeintenanceTsumitateKin = uriageshiireIppanKyotsu + tokuteiKazeiShiireZeigaku + RoundDown((henkanIppanKyotsu + tokuteiKyotsuShiireZeigaku) * komonsakiInfoDs.M_CmmKomonsakiInfo(0).JunzuruWariai / 100, 0)
+                    kojoTaishoShiireZeigaku = uriageshiireIppanKyotsu + tokuteiKazeiShiireZeigaku + RoundDown((henkanIppanKyotsu + tokuteiKyotsuShiireZeigaku) * komonsakiInfoDs.M_CmmKomonsakiInfo(0).JunzuruWariai / 100, 0)
                 End If
 
                 ' This per-category figure is what ReCalcR01Y10MShohizei receives below, so every
                 ' category key must be filled before that call.
-                zeiritsuKbnList.Item(zeiritsuKbnList10Per(i)) = isMeintenanceTsumitateKin
+                zeiritsuKbnList.Item(zeiritsuKbnList10Per(i)) = kojoTaishoShiireZeigaku
 
-                calcKekkaList(k, 9) += isMeintenanceTsumitateKin
+                calcKekkaList(k, 9) += kojoTaishoShiireZeigaku
             Next
         End If
 
@@ -371,10 +371,10 @@ Partial Public Class ZaiShKeisanHohoBetsuOutputCreateLogic
 
         ' Same string test as above. Any value other than the string "1" recomputes columns 12 and
         ' 13 from the rate-category totals.
-        If "1".Equals(wkDjo.Item("KoujoZeigakuCalc")) Then
-            calcKekkaList(k, 12) = NDec(wkDjo.Item("IppanKingaku9")) - NDec(wkDjo.Item("IppanKingaku8"))
+        If "1".Equals(wkShinkokusho.Item("KoujoZeigakuCalc")) Then
+            calcKekkaList(k, 12) = NDec(wkShinkokusho.Item("IppanKingaku9")) - NDec(wkShinkokusho.Item("IppanKingaku8"))
             '課税売上げ返還等に係る控除税額
-            calcKekkaList(k, 13) = NDec(wkDjo.Item("IppanKingaku20")) - NDec(wkDjo.Item("IppanKingaku19"))
+            calcKekkaList(k, 13) = NDec(wkShinkokusho.Item("IppanKingaku20")) - NDec(wkShinkokusho.Item("IppanKingaku19"))
         Else
             Dim k6pData As Dictionary(Of ZaiShKeisanHohoBetsuOutputCreateLogic.ReCalcR01Y10MShohizeiKey, Decimal)
 
