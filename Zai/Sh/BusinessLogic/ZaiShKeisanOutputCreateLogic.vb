@@ -406,7 +406,7 @@ Public Class ZaiShKeisanOutputCreateLogic
         Dim ListDsKeisanOutputMeisai As List(Of CZaiKeisanOutputMeisaiData)
         Dim drKeisanOutputMeisai As CZaiKeisanOutputMeisaiData.C_ZaiKeisanOutputMeisaiRow
         Dim drShohizeiUchiwake() As CZaiShohizeiUchiwakeInfoData.C_ZaiShohizeiUchiwakeInfoRow
-        Dim shoriDrSuivant As CZaiShohizeiUchiwakeInfoData.C_ZaiShohizeiUchiwakeInfoRow
+        Dim shoriDr As CZaiShohizeiUchiwakeInfoData.C_ZaiShohizeiUchiwakeInfoRow
         Dim shoriDrPrec As CZaiShohizeiUchiwakeInfoData.C_ZaiShohizeiUchiwakeInfoRow
         Dim shoriDr10Overflow As CZaiKeisanOutputMeisaiData.C_ZaiKeisanOutputMeisaiRow
         Dim kansenhyojikbnOverflow As Boolean = False
@@ -438,7 +438,7 @@ Public Class ZaiShKeisanOutputCreateLogic
 
 
                 For j As Integer = 0 To (drShohizeiUchiwake.Length - 1)
-                    shoriDrSuivant = drShohizeiUchiwake(j)
+                    shoriDr = drShohizeiUchiwake(j)
 
                     drKeisanOutputMeisai = DsKeisanOutputMeisai.C_ZaiKeisanOutputMeisai.NewC_ZaiKeisanOutputMeisaiRow()
 
@@ -446,65 +446,65 @@ Public Class ZaiShKeisanOutputCreateLogic
                     ' sales gets no number.
                     drKeisanOutputMeisai.Renban = j + 1
 
-                    drKeisanOutputMeisai.KamokuNaibuID = shoriDrSuivant.KamokuNaibuID
-                    drKeisanOutputMeisai.HojoNaibuID = shoriDrSuivant.HojoNaibuID
+                    drKeisanOutputMeisai.KamokuNaibuID = shoriDr.KamokuNaibuID
+                    drKeisanOutputMeisai.HojoNaibuID = shoriDr.HojoNaibuID
                     '消費税
-                    drKeisanOutputMeisai.Zeiritsu = shoriDrSuivant.Zeiritsu
-                    drKeisanOutputMeisai.ZeiritsuKbn = shoriDrSuivant.ZeiritsuKbn
+                    drKeisanOutputMeisai.Zeiritsu = shoriDr.Zeiritsu
+                    drKeisanOutputMeisai.ZeiritsuKbn = shoriDr.ZeiritsuKbn
                     ' 国税税率の追加
-                    drKeisanOutputMeisai.NationalTexRate = shoriDrSuivant.NationalTexRate
+                    drKeisanOutputMeisai.NationalTexRate = shoriDr.NationalTexRate
                     ' 軽減税率対象フラグの追加
-                    drKeisanOutputMeisai.IsReducedTax = shoriDrSuivant.IsReducedTax
+                    drKeisanOutputMeisai.IsReducedTax = shoriDr.IsReducedTax
 
-                    drKeisanOutputMeisai.KanjoKamokuCode = shoriDrSuivant.KamokuCode
+                    drKeisanOutputMeisai.KanjoKamokuCode = shoriDr.KamokuCode
 
                     '科目区分が科目の場合
-                    If shoriDrSuivant.KamokuKbn.Equals("0") Then
+                    If shoriDr.KamokuKbn.Equals("0") Then
                         drKeisanOutputMeisai.HojoKamokuCode = String.Empty
                         '同レコードの科目NaibuIDと前レコードの科目NaibuID
-                        If (jyuniIndexZeroNaibuID = shoriDrSuivant.KamokuNaibuID) Then
+                        If (jyuniIndexZeroNaibuID = shoriDr.KamokuNaibuID) Then
                             drKeisanOutputMeisai.KamokuCode = String.Empty
                             drKeisanOutputMeisai.HyojiName = String.Empty
 
                         Else
-                            drKeisanOutputMeisai.KamokuCode = shoriDrSuivant.KamokuCode.ToString()
-                            drKeisanOutputMeisai.HyojiName = shoriDrSuivant.HyojiName
+                            drKeisanOutputMeisai.KamokuCode = shoriDr.KamokuCode.ToString()
+                            drKeisanOutputMeisai.HyojiName = shoriDr.HyojiName
                             ' RowHeaderHyoJiKbn marks an account that also has sub-account
                             ' rows with the same KamokuCode in this ID. KamokuCode goes into
                             ' the filter unquoted, while KamokuKbn is quoted.
-                            If 0 < shohizeiUchiwakeData.C_ZaiShohizeiUchiwakeInfo.Select(String.Format("ShohizeiUchiwakeID = {0} AND GyoKbn = 0 AND KamokuCode = {1} AND KamokuKbn ='1'", i, shoriDrSuivant.KamokuCode)).Length Then
+                            If 0 < shohizeiUchiwakeData.C_ZaiShohizeiUchiwakeInfo.Select(String.Format("ShohizeiUchiwakeID = {0} AND GyoKbn = 0 AND KamokuCode = {1} AND KamokuKbn ='1'", i, shoriDr.KamokuCode)).Length Then
                                 drKeisanOutputMeisai.RowHeaderHyoJiKbn = True
                             End If
 
                         End If
 
                         '科目区分が補助科目の場合
-                    ElseIf shoriDrSuivant.KamokuKbn.Equals("1") Then
-                        drKeisanOutputMeisai.HojoKamokuCode = shoriDrSuivant.HojoCode
+                    ElseIf shoriDr.KamokuKbn.Equals("1") Then
+                        drKeisanOutputMeisai.HojoKamokuCode = shoriDr.HojoCode
 
                         '同レコードの科目NaibuIDと前レコードの科目NaibuID
-                        If (jyuniIndexZeroNaibuID = shoriDrSuivant.KamokuNaibuID) Then
-                            If jyuniIndexZeroKamokuKbn.Equals(shoriDrSuivant.KamokuKbn) Then
-                                If (jyuniIndexZeroHojoNaibuID = shoriDrSuivant.HojoNaibuID) Then
+                        If (jyuniIndexZeroNaibuID = shoriDr.KamokuNaibuID) Then
+                            If jyuniIndexZeroKamokuKbn.Equals(shoriDr.KamokuKbn) Then
+                                If (jyuniIndexZeroHojoNaibuID = shoriDr.HojoNaibuID) Then
                                     drKeisanOutputMeisai.KamokuCode = String.Empty
                                     drKeisanOutputMeisai.HyojiName = String.Empty
 
 
                                 Else
-                                    drKeisanOutputMeisai.KamokuCode = shoriDrSuivant.HojoCode
-                                    drKeisanOutputMeisai.HyojiName = shoriDrSuivant.HojoHyojiName
+                                    drKeisanOutputMeisai.KamokuCode = shoriDr.HojoCode
+                                    drKeisanOutputMeisai.HyojiName = shoriDr.HojoHyojiName
 
 
                                 End If
                             Else
-                                drKeisanOutputMeisai.KamokuCode = shoriDrSuivant.HojoCode
-                                drKeisanOutputMeisai.HyojiName = shoriDrSuivant.HojoHyojiName
+                                drKeisanOutputMeisai.KamokuCode = shoriDr.HojoCode
+                                drKeisanOutputMeisai.HyojiName = shoriDr.HojoHyojiName
 
 
                             End If
                         Else
-                            drKeisanOutputMeisai.KamokuCode = shoriDrSuivant.HojoCode
-                            drKeisanOutputMeisai.HyojiName = shoriDrSuivant.HojoHyojiName
+                            drKeisanOutputMeisai.KamokuCode = shoriDr.HojoCode
+                            drKeisanOutputMeisai.HyojiName = shoriDr.HojoHyojiName
 
 
                         End If
@@ -513,9 +513,9 @@ Public Class ZaiShKeisanOutputCreateLogic
 
                     ' Recorded after both branches, so the next row compares against this one
                     ' whatever its kind.
-                    jyuniIndexZeroNaibuID = shoriDrSuivant.KamokuNaibuID
-                    jyuniIndexZeroKamokuKbn = shoriDrSuivant.KamokuKbn
-                    jyuniIndexZeroHojoNaibuID = shoriDrSuivant.HojoNaibuID
+                    jyuniIndexZeroNaibuID = shoriDr.KamokuNaibuID
+                    jyuniIndexZeroKamokuKbn = shoriDr.KamokuKbn
+                    jyuniIndexZeroHojoNaibuID = shoriDr.HojoNaibuID
 
 
                     drKeisanOutputMeisai.KakkoHyojiKbn = False
@@ -525,7 +525,7 @@ Public Class ZaiShKeisanOutputCreateLogic
                     If j = drShohizeiUchiwake.Length - 1 Then
                         drKeisanOutputMeisai.KasenHyojiKbn = True
 
-                    ElseIf shoriDrSuivant.BSPLKbn.Equals(drShohizeiUchiwake(j + 1).BSPLKbn) Then    'BSが変わる
+                    ElseIf shoriDr.BSPLKbn.Equals(drShohizeiUchiwake(j + 1).BSPLKbn) Then    'BSが変わる
 
                         drKeisanOutputMeisai.KasenHyojiKbn = False
                     Else
@@ -533,46 +533,46 @@ Public Class ZaiShKeisanOutputCreateLogic
 
                     End If
 
-                    drKeisanOutputMeisai.KariKashiKbn = shoriDrSuivant.KariKashiKbn
-                    drKeisanOutputMeisai.BSPLKbn = shoriDrSuivant.BSPLKbn
-                    drKeisanOutputMeisai.KamokuKbn = shoriDrSuivant.KamokuKbn
+                    drKeisanOutputMeisai.KariKashiKbn = shoriDr.KariKashiKbn
+                    drKeisanOutputMeisai.BSPLKbn = shoriDr.BSPLKbn
+                    drKeisanOutputMeisai.KamokuKbn = shoriDr.KamokuKbn
 
                     ' Null amounts print as 0 rather than blank, and the same pattern repeats
                     ' for each amount column below.
-                    If shoriDrSuivant.IsZeinukiTorihikiKingakuNull() = True Then
+                    If shoriDr.IsZeinukiTorihikiKingakuNull() = True Then
                         drKeisanOutputMeisai.ZeinukiTorihikiKingaku = 0
                     Else
-                        drKeisanOutputMeisai.ZeinukiTorihikiKingaku = shoriDrSuivant.ZeinukiTorihikiKingaku
+                        drKeisanOutputMeisai.ZeinukiTorihikiKingaku = shoriDr.ZeinukiTorihikiKingaku
                     End If
 
-                    If shoriDrSuivant.IsZeinukiTorihikiShohizeiNull() = True Then
+                    If shoriDr.IsZeinukiTorihikiShohizeiNull() = True Then
                         drKeisanOutputMeisai.ZeinukiTorihikiShohizei = 0
                     Else
-                        drKeisanOutputMeisai.ZeinukiTorihikiShohizei = shoriDrSuivant.ZeinukiTorihikiShohizei
+                        drKeisanOutputMeisai.ZeinukiTorihikiShohizei = shoriDr.ZeinukiTorihikiShohizei
                     End If
 
-                    If shoriDrSuivant.IsZeikomiTorihikiKingakuNull() = True Then
+                    If shoriDr.IsZeikomiTorihikiKingakuNull() = True Then
                         drKeisanOutputMeisai.ZeikomiTorihikiKingaku = 0
                     Else
-                        drKeisanOutputMeisai.ZeikomiTorihikiKingaku = shoriDrSuivant.ZeikomiTorihikiKingaku
+                        drKeisanOutputMeisai.ZeikomiTorihikiKingaku = shoriDr.ZeikomiTorihikiKingaku
                     End If
 
-                    If shoriDrSuivant.IsZeikomiTorihikiFurikaeShohizeiNull() = True Then
+                    If shoriDr.IsZeikomiTorihikiFurikaeShohizeiNull() = True Then
                         drKeisanOutputMeisai.ZeikomiTorihikiFurikaeShohizei = 0
                     Else
-                        drKeisanOutputMeisai.ZeikomiTorihikiFurikaeShohizei = shoriDrSuivant.ZeikomiTorihikiFurikaeShohizei
+                        drKeisanOutputMeisai.ZeikomiTorihikiFurikaeShohizei = shoriDr.ZeikomiTorihikiFurikaeShohizei
                     End If
 
-                    If shoriDrSuivant.IsKazeiUriagedakaNull() = True Then
+                    If shoriDr.IsKazeiUriagedakaNull() = True Then
                         drKeisanOutputMeisai.KazeiUriagedaka = 0
                     Else
-                        drKeisanOutputMeisai.KazeiUriagedaka = shoriDrSuivant.KazeiUriagedaka
+                        drKeisanOutputMeisai.KazeiUriagedaka = shoriDr.KazeiUriagedaka
                     End If
 
-                    If shoriDrSuivant.IsYushutsuNull() Then
+                    If shoriDr.IsYushutsuNull() Then
                         drKeisanOutputMeisai.Yushutsu = 0
                     Else
-                        drKeisanOutputMeisai.Yushutsu = shoriDrSuivant.Yushutsu
+                        drKeisanOutputMeisai.Yushutsu = shoriDr.Yushutsu
                     End If
 
                     ' These flags default to 0 and are set to 1 only in the final branch
@@ -588,16 +588,16 @@ Public Class ZaiShKeisanOutputCreateLogic
                     drKeisanOutputMeisai.TotalKingaku = 0
                     drKeisanOutputMeisai.TotalKingakuKbn = 0
 
-                    If shoriDrSuivant.IsHiKazeiYushutsuNull() = True Then
+                    If shoriDr.IsHiKazeiYushutsuNull() = True Then
                         drKeisanOutputMeisai.HiKazeiYushutsu = 0
                     Else
-                        drKeisanOutputMeisai.HiKazeiYushutsu = shoriDrSuivant.HiKazeiYushutsu
+                        drKeisanOutputMeisai.HiKazeiYushutsu = shoriDr.HiKazeiYushutsu
                     End If
 
-                    If shoriDrSuivant.IsZeigaiTorihikiNull() = True Then
+                    If shoriDr.IsZeigaiTorihikiNull() = True Then
                         drKeisanOutputMeisai.ZeigaiTorihiki = 0
                     Else
-                        drKeisanOutputMeisai.ZeigaiTorihiki = shoriDrSuivant.ZeigaiTorihiki
+                        drKeisanOutputMeisai.ZeigaiTorihiki = shoriDr.ZeigaiTorihiki
                     End If
 
                     drKeisanOutputMeisai.ZeigaiTorihikiKbn = 0
@@ -611,14 +611,14 @@ Public Class ZaiShKeisanOutputCreateLogic
                     ' and only repeat lines get ZeigaiTorihikiKbn 1.
                     If (j > 0) Then
                         shoriDrPrec = drShohizeiUchiwake(j - 1)
-                        If shoriDrSuivant.KamokuCode = shoriDrPrec.KamokuCode _
-                            AndAlso shoriDrSuivant.KamokuKbn.Equals(shoriDrPrec.KamokuKbn) AndAlso shoriDrSuivant.HojoCode.Equals(shoriDrPrec.HojoCode) Then
+                        If shoriDr.KamokuCode = shoriDrPrec.KamokuCode _
+                            AndAlso shoriDr.KamokuKbn.Equals(shoriDrPrec.KamokuKbn) AndAlso shoriDr.HojoCode.Equals(shoriDrPrec.HojoCode) Then
                             '科目、科目区分、補助科目が前レコードまで同じ場合（貸借が異なる場合)
                             drKeisanOutputMeisai.ZeigaiTorihikiKbn = 1
                             drKeisanOutputMeisai.TotalKingakuKbn = 1
 
 
-                        ElseIf shoriDrSuivant.BSPLKbn.Equals(BSPLKbnBS) OrElse tblDuplication.Rows.Find(New Object() {shoriDrSuivant.KamokuNaibuID, shoriDrSuivant.KamokuKbn, shoriDrSuivant.HojoNaibuID}) IsNot Nothing Then
+                        ElseIf shoriDr.BSPLKbn.Equals(BSPLKbnBS) OrElse tblDuplication.Rows.Find(New Object() {shoriDr.KamokuNaibuID, shoriDr.KamokuKbn, shoriDr.HojoNaibuID}) IsNot Nothing Then
 
                             drKeisanOutputMeisai.TotalKingakuKbn = 2
 
@@ -626,7 +626,7 @@ Public Class ZaiShKeisanOutputCreateLogic
 
                     Else
 
-                        If shoriDrSuivant.BSPLKbn.Equals(BSPLKbnBS) OrElse tblDuplication.Rows.Find(New Object() {shoriDrSuivant.KamokuNaibuID, shoriDrSuivant.KamokuKbn, shoriDrSuivant.HojoNaibuID}) IsNot Nothing Then
+                        If shoriDr.BSPLKbn.Equals(BSPLKbnBS) OrElse tblDuplication.Rows.Find(New Object() {shoriDr.KamokuNaibuID, shoriDr.KamokuKbn, shoriDr.HojoNaibuID}) IsNot Nothing Then
 
                             drKeisanOutputMeisai.TotalKingakuKbn = 2
 
@@ -634,26 +634,26 @@ Public Class ZaiShKeisanOutputCreateLogic
                     End If
 
 
-                    If IsDBNull(shoriDrSuivant.TotalKingaku) Then
+                    If IsDBNull(shoriDr.TotalKingaku) Then
                         drKeisanOutputMeisai.TotalKingaku = 0
 
                     Else
-                        drKeisanOutputMeisai.TotalKingaku = shoriDrSuivant.TotalKingaku
+                        drKeisanOutputMeisai.TotalKingaku = shoriDr.TotalKingaku
 
                     End If
 
-                    drKeisanOutputMeisai.TokuteiKazeiShiire = shoriDrSuivant.TokuteiKazeiShiire
+                    drKeisanOutputMeisai.TokuteiKazeiShiire = shoriDr.TokuteiKazeiShiire
 
 
                     '売上の場合
-                    If shoriDrSuivant.ShohizeiUchiwakeID = 0 Then
+                    If shoriDr.ShohizeiUchiwakeID = 0 Then
                         '有価証券譲渡がある場合
-                        If Not shoriDrSuivant.IsYukashokenJyotoNull AndAlso shoriDrSuivant.YukashokenJyoto <> 0 Then
-                            drKeisanOutputMeisai.Hikazei = shoriDrSuivant.YukashokenJyoto
+                        If Not shoriDr.IsYukashokenJyotoNull AndAlso shoriDr.YukashokenJyoto <> 0 Then
+                            drKeisanOutputMeisai.Hikazei = shoriDr.YukashokenJyoto
                             drKeisanOutputMeisai.KakkoHyojiKbn = True
 
                             '非課税売上　∧　有価証券含む売上 
-                            If Not shoriDrSuivant.IsHiKazeiUriageNull AndAlso shoriDrSuivant.HiKazeiUriage <> 0 Then
+                            If Not shoriDr.IsHiKazeiUriageNull AndAlso shoriDr.HiKazeiUriage <> 0 Then
                                 ' The second line carries the non-taxable sales when a
                                 ' securities transfer already fills the non-taxable column. It
                                 ' copies the identifying and rate fields of this row but
@@ -679,7 +679,7 @@ Public Class ZaiShKeisanOutputCreateLogic
                                 ' 軽減税率対象フラグの追加
                                 shoriDr10Overflow.IsReducedTax = drKeisanOutputMeisai.IsReducedTax
                                 '非課税売上
-                                shoriDr10Overflow.Hikazei = shoriDrSuivant.HiKazeiUriage
+                                shoriDr10Overflow.Hikazei = shoriDr.HiKazeiUriage
                                 '税抜経理の課税取引・非課税取引2欄目
                                 shoriDr10Overflow.ZeigaiTorihikiKbn = 1
 
@@ -691,7 +691,7 @@ Public Class ZaiShKeisanOutputCreateLogic
                         Else
                             '売上、PL,非課税売上のとき
 
-                            drKeisanOutputMeisai.Hikazei = shoriDrSuivant.HiKazeiUriage
+                            drKeisanOutputMeisai.Hikazei = shoriDr.HiKazeiUriage
                         End If
 
 
@@ -700,10 +700,10 @@ Public Class ZaiShKeisanOutputCreateLogic
                         drKeisanOutputMeisai.TokuteiKazeiShiireKbn = 1
 
 
-                    ElseIf shoriDrSuivant.ShohizeiUchiwakeID = 2 Then
+                    ElseIf shoriDr.ShohizeiUchiwakeID = 2 Then
 
                         '仕入の場合
-                        drKeisanOutputMeisai.Hikazei = shoriDrSuivant.HiKazeiShiire
+                        drKeisanOutputMeisai.Hikazei = shoriDr.HiKazeiShiire
                         drKeisanOutputMeisai.TokuteiKazeiShiireKbn = 0
 
                     Else
@@ -715,7 +715,7 @@ Public Class ZaiShKeisanOutputCreateLogic
                         drKeisanOutputMeisai.Hikazei = 0
 
                         ' ID 6 is the only ID in this branch with TokuteiKazeiShiireKbn at 0.
-                        If shoriDrSuivant.ShohizeiUchiwakeID = 6 Then
+                        If shoriDr.ShohizeiUchiwakeID = 6 Then
                             drKeisanOutputMeisai.TokuteiKazeiShiireKbn = 0
                         Else
                             drKeisanOutputMeisai.TokuteiKazeiShiireKbn = 1
