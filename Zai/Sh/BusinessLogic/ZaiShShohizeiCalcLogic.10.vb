@@ -20,12 +20,12 @@ Partial Public Class ZaiShShohizeiCalcLogic
         ' Extra arguments follow the context in their given order. A Nothing or empty ParamArray
         ' means the method is called with the context alone.
         If Not (methodParams Is Nothing) AndAlso 1 <= methodParams.Length Then
-            Dim rogic As System.Collections.ArrayList = New System.Collections.ArrayList
-            rogic.Add(shohizeiUserContext)
-            rogic.AddRange(methodParams)
+            Dim shzMethodParameter As System.Collections.ArrayList = New System.Collections.ArrayList
+            shzMethodParameter.Add(shohizeiUserContext)
+            shzMethodParameter.AddRange(methodParams)
             ' DirectCast fails if the called method returns anything other than a DataSet. A
             ' return of Nothing passes through as Nothing.
-            subSystemData = DirectCast(InstanceUtil.ExcuteInstanceMethod(instance, targetMethodName, DirectCast(rogic.ToArray(GetType(Object)), Object())), DataSet)
+            subSystemData = DirectCast(InstanceUtil.ExcuteInstanceMethod(instance, targetMethodName, DirectCast(shzMethodParameter.ToArray(GetType(Object)), Object())), DataSet)
         Else
             subSystemData = DirectCast(InstanceUtil.ExcuteInstanceMethod(instance, targetMethodName, shohizeiUserContext), DataSet)
         End If
