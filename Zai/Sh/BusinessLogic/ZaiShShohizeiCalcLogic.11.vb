@@ -271,13 +271,13 @@ Partial Public Class ZaiShShohizeiCalcLogic
             Dim keisanshikiIndex As Integer = 0
             ' The largest of the twelve amounts wins. The test is a strict "<", so a tie keeps the
             ' earlier column, which means method 18 is preferred over 19, and so on.
-            Dim deff As Decimal = NullReplace.NDec(sourceRow(tempColumnList(keisanshikiIndex)))
-            Dim tempDeff As Decimal = 0
+            Dim maxValue As Decimal = NullReplace.NDec(sourceRow(tempColumnList(keisanshikiIndex)))
+            Dim testvalue As Decimal = 0
             For i As Integer = keisanshikiIndex + 1 To tempColumnList.Length - 1
-                tempDeff = NullReplace.NDec(sourceRow(tempColumnList(i)))
-                If deff < tempDeff Then
+                testvalue = NullReplace.NDec(sourceRow(tempColumnList(i)))
+                If maxValue < testvalue Then
                     keisanshikiIndex = i
-                    deff = tempDeff
+                    maxValue = testvalue
                 End If
             Next
             ' The flag is True when the method picked from Jigyo1/Jigyo2 differs from the method
