@@ -142,14 +142,14 @@ Partial Public Class ZaiShShohizeiCalcLogic
         Next
 
         '課税売上・非課税売上共通用
-        Dim doneir As CZaiJigyoBunruiCalcKekkaInfo2Data.C_ZaiJigyoBunruiCalcKekkaInfo2Row() =
+        Dim sourceRows As CZaiJigyoBunruiCalcKekkaInfo2Data.C_ZaiJigyoBunruiCalcKekkaInfo2Row() =
             CType(sourceDt.Select(String.Format("ZeiritsuKbn = '{0}'", "0")), CZaiJigyoBunruiCalcKekkaInfo2Data.C_ZaiJigyoBunruiCalcKekkaInfo2Row())
 
         ' The row with ZeiritsuKbn "0" holds the figures shared across rates. The formula is
         ' chosen and checked only when exactly one such row exists.
-        If doneir.Length = 1 Then
+        If sourceRows.Length = 1 Then
 
-            Dim r As CZaiJigyoBunruiCalcKekkaInfo2Data.C_ZaiJigyoBunruiCalcKekkaInfo2Row = doneir(0)
+            Dim r As CZaiJigyoBunruiCalcKekkaInfo2Data.C_ZaiJigyoBunruiCalcKekkaInfo2Row = sourceRows(0)
 
             ' Code "1" fixes formula 20 and code "2" fixes formula 21. Code "3" picks 22 to 36
             ' from the two business types.
@@ -249,7 +249,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
             ' column was not written in this call and jigyo is whatever the row already held.
             Dim jigyo As Integer = NullReplace.NInt(yoshikiRow("Fhyo5_2Keisanshiki37D"))
 
-            Dim instance As CZaiJigyoBunruiCalcKekkaInfo2Data.C_ZaiJigyoBunruiCalcKekkaInfo2Row = doneir(0)
+            Dim instance As CZaiJigyoBunruiCalcKekkaInfo2Data.C_ZaiJigyoBunruiCalcKekkaInfo2Row = sourceRows(0)
             ' fieldArray and jigyoArray line up by position, 17 entries each:
             ' GensokuKeisanZeigaku goes with formula 20 and SanshutsuNN with formula NN. Keep
             ' both arrays in step when adding a formula.
