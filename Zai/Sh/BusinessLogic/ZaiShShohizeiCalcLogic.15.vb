@@ -285,7 +285,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
         End If
 
         '事業分類計算結果2変換結果の売上対価の返還等に係る税額の控除対象課税仕入区分をチェックする
-        Dim isUseUriageDaikKeeSeizoNaichimei As Boolean = False
+        Dim isTokureitekiyoYuko As Boolean = False
         ' The flag starts False, so an empty sourceDtKazeikikankei leaves it False.
         Dim tekiyoKojoTaishoShiireZeigakuKbn As String = String.Empty
 
@@ -296,13 +296,13 @@ Partial Public Class ZaiShShohizeiCalcLogic
             ' first match, so later rows are not examined.
             If "2".Equals(tekiyoKojoTaishoShiireZeigakuKbn) OrElse _
                "3".Equals(tekiyoKojoTaishoShiireZeigakuKbn) Then
-                isUseUriageDaikKeeSeizoNaichimei = True
+                isTokureitekiyoYuko = True
                 Exit For
             End If
         Next
         '表示のみをコントロールする
 
-        If isUseJigyobunrui = True AndAlso isUseUriageDaikKeeSeizoNaichimei Then
+        If isUseJigyobunrui = True AndAlso isTokureitekiyoYuko Then
             ' Both flags are only shown when the business classification is in use and at
             ' least one row has class "2" or "3". Like TokureiYuko/TokureiMuko, this pair is
             ' always set as opposites.
