@@ -196,7 +196,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
         Dim shiharaiKinnk0D5P As Decimal = 0 '課税売上に係る金額から対価の返還等に係る金額を差し引いた額の合計
         Dim Uriage30 As Decimal = 0         '課税区分30の集計額
         Dim Uriage31 As Decimal = 0         '課税区分31の集計額
-        Dim TokureiridatsuTeishidesuShiharaidaka As Decimal = 0            '中間納付譲渡割額の合計
+        Dim jotowarigakukei As Decimal = 0            '中間納付譲渡割額の合計
 
         ' The two shared arrays are read in parallel, so they must be filled and of equal
         ' length before this runs. Entry ix pairs a rate code with its divisor.
@@ -236,7 +236,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
             Uriage31 += TotalShohizeiDenpyoCalc(sourceDtTotalShohizei, shukeiColumnNames("F"), YushutsUri31KazeiKbn, value)
 
 
-            TokureiridatsuTeishidesuShiharaidaka += TotalShohizeiDenpyoCalc(sourceDtTotalShohizei, shukeiColumnNames("F"), KazeiKubunChukanNofuJotowarigaku, value)
+            jotowarigakukei += TotalShohizeiDenpyoCalc(sourceDtTotalShohizei, shukeiColumnNames("F"), KazeiKubunChukanNofuJotowarigaku, value)
         Next
 
         row("KaniKingaku10") = zeigakukei
@@ -246,7 +246,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
         If 0 < zenkiZenzenkiShohizeigakuData.M_ZaiZenkiZenzenkiShohizeigaku.Count Then
             row("KaniKingaku16") = zenkiZenzenkiShohizeigakuData.M_ZaiZenkiZenzenkiShohizeigaku(0).KazeiUriagedaka + zenkiZenzenkiShohizeigakuData.M_ZaiZenkiZenzenkiShohizeigaku(0).YushutuUriagedaka
         End If
-        row("KaniKingaku21") = TokureiridatsuTeishidesuShiharaidaka
+        row("KaniKingaku21") = jotowarigakukei
 
         ' Exactly one of TokureiYuko and TokureiMuko is True.
         If uriagewariai Then
