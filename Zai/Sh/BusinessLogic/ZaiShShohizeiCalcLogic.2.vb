@@ -1019,12 +1019,12 @@ Partial Public Class ZaiShShohizeiCalcLogic
       targetKazeiKbn = 0
 
       ' 2種類の事業による計算結果の中で最も大きい金額を設定する
-      For cSetTaishokeikajigyoZeikomiKingaku = 20 To 29
-        dtZeinukiKingaku = NDec(cZaiJigyoBunruiCalcKekkaInfoDataTotal.Item(String.Format("Sanshutsu{0}", cSetTaishokeikajigyoZeikomiKingaku)))
+      For sanshutsuNo = 20 To 29
+        dtZeinukiKingaku = NDec(cZaiJigyoBunruiCalcKekkaInfoDataTotal.Item(String.Format("Sanshutsu{0}", sanshutsuNo)))
 
         If dtZeikomiKingaku < dtZeinukiKingaku Then
           dtZeikomiKingaku = dtZeinukiKingaku
-          targetKazeiKbn = cSetTaishokeikajigyoZeikomiKingaku
+          targetKazeiKbn = sanshutsuNo
         End If
       Next
 
