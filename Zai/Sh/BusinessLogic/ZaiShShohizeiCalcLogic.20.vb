@@ -130,25 +130,25 @@ Partial Public Class ZaiShShohizeiCalcLogic
 
         ' In VB, a Decimal set to Nothing is 0, so both sums start at zero. An empty rate list
         ' leaves KaniKingaku10 and KaniKingaku21 at 0.
-        Dim maxValuecode10per As Decimal = Nothing
-        Dim maxValuecode21per As Decimal = Nothing
+        Dim zeigakukei As Decimal = Nothing
+        Dim jotowarigakukei As Decimal = Nothing
 
         '----10%の税率区分ごとに中間納付税額・中間納付譲渡割額を集計----
-        Dim JikoTenkyoSetteizeishuKey As String = Nothing
+        Dim zeiritsuKbnKey As String = Nothing
         ' ZeiritsuKubunList10Per must be assigned before this runs, because For Each over
         ' Nothing throws.
-        For Each sJikoTenkyoSetteizeishu As String In ZeiritsuKubunList10Per
-            JikoTenkyoSetteizeishuKey = sJikoTenkyoSetteizeishu
+        For Each sZeiritsuKbn As String In ZeiritsuKubunList10Per
+            zeiritsuKbnKey = sZeiritsuKbn
 
             ' Both totals read the same column, shukeiColumnNames("F"), and differ only by the
             ' tax category code. Example: two 10% rate categories with interim tax of 30,000
             ' and 20,000 give KaniKingaku10 = 50,000.
-            maxValuecode10per = maxValuecode10per + TotalShohizeiDenpyoCalc(sourceDtTotalShohizei, shukeiColumnNames.Item("F"), KazeiKubunChukanNofuZeigaku, JikoTenkyoSetteizeishuKey)
-            maxValuecode21per = maxValuecode21per + TotalShohizeiDenpyoCalc(sourceDtTotalShohizei, shukeiColumnNames.Item("F"), KazeiKubunChukanNofuJotowarigaku, JikoTenkyoSetteizeishuKey)
+            zeigakukei = zeigakukei + TotalShohizeiDenpyoCalc(sourceDtTotalShohizei, shukeiColumnNames.Item("F"), KazeiKubunChukanNofuZeigaku, zeiritsuKbnKey)
+            jotowarigakukei = jotowarigakukei + TotalShohizeiDenpyoCalc(sourceDtTotalShohizei, shukeiColumnNames.Item("F"), KazeiKubunChukanNofuJotowarigaku, zeiritsuKbnKey)
         Next
 
         '----項目番号10は中間納付税額の値を転記----
-        targetRowShinkokushoKani("KaniKingaku10") = (maxValuecode10per)
+        targetRowShinkokushoKani("KaniKingaku10") = (zeigakukei)
 
         '----項目番号15は分割計算結果の値を転記----
         targetRowShinkokushoKani("KaniKingaku15") = targetRowZaiDivideVR051Calc.NShinkokushoKani_KaniKingaku15
@@ -159,7 +159,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
         End If
 
         '----項目番号21は中間納付譲渡割額の値を転記----
-        targetRowShinkokushoKani("KaniKingaku21") = maxValuecode21per
+        targetRowShinkokushoKani("KaniKingaku21") = jotowarigakukei
 
         '----項目番号34 項目番号35から項目番号38の上欄の項目のうち条件に該当するものひとつのみを転記(特例力有無)----
         Dim CommonBusinessLogic As New CmmKomonsakiInvoiceInfoDac
@@ -169,7 +169,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
                                                                         Nothing, _
                                                                         Nothing, _
                                                                         userContext.SubSystemVersion), CmmKomonsakiInvoiceInfoData)
-        ' When this query returns Nothing or no rows, entyaryuEarlyShohizei stays Nothing, and
+        ' When this query returns Nothing or no rows, komonsakiEarlyShohizeiInfoRow stays Nothing, and
         ' the flags below fall back to basic info.
         Dim komonsakiEarlyShohizeiInfoData As CmmKomonsakiEarlyShohizeiInfoData
         komonsakiEarlyShohizeiInfoData = CType(New CmmKomonsakiEarlyShohizeiInfoDac().SelectInfo(userContext.JimushoID, _
@@ -177,10 +177,10 @@ Partial Public Class ZaiShShohizeiCalcLogic
                                                                                                  Nothing, _
                                                                                                  Nothing, _
                                                                                                  userContext.SubSystemVersion), CmmKomonsakiEarlyShohizeiInfoData)
-        Dim entyaryuEarlyShohizei As CmmKomonsakiEarlyShohizeiInfoData.M_CmmKomonsakiEarlyShohizeiInfoRow = Nothing
+        Dim komonsakiEarlyShohizeiInfoRow As CmmKomonsakiEarlyShohizeiInfoData.M_CmmKomonsakiEarlyShohizeiInfoRow = Nothing
         If komonsakiEarlyShohizeiInfoData IsNot Nothing AndAlso _
             komonsakiEarlyShohizeiInfoData.M_CmmKomonsakiEarlyShohizeiInfo.Count <> 0 Then
-            entyaryuEarlyShohizei = komonsakiEarlyShohizeiInfoData.M_CmmKomonsakiEarlyShohizeiInfo.Item(0)
+            komonsakiEarlyShohizeiInfoRow = komonsakiEarlyShohizeiInfoData.M_CmmKomonsakiEarlyShohizeiInfo.Item(0)
         End If
 
         ' Before the cutoff date, TokureiYuko and TokureiMuko are exact opposites. From the
@@ -189,9 +189,9 @@ Partial Public Class ZaiShShohizeiCalcLogic
         ' "0" to "3" makes IsUriageShohizeiSanshutsuTsumiageKeisanHosiki throw.
         ' C_ZaiDivideJudgement must hold at least one row.
         If zaiDivideJudgementData.C_ZaiDivideJudgement(0).DateFrom < New Date(2023, 10, 1) Then
-            If (entyaryuEarlyShohizei IsNot Nothing AndAlso
-                IsUriageShohizeiSanshutsuTsumiageKeisanHosiki(entyaryuEarlyShohizei.ShohizeiCalcMethodKbn)) OrElse
-                (entyaryuEarlyShohizei Is Nothing AndAlso
+            If (komonsakiEarlyShohizeiInfoRow IsNot Nothing AndAlso
+                IsUriageShohizeiSanshutsuTsumiageKeisanHosiki(komonsakiEarlyShohizeiInfoRow.ShohizeiCalcMethodKbn)) OrElse
+                (komonsakiEarlyShohizeiInfoRow Is Nothing AndAlso
                  IsUriageShohizeiSanshutsuTsumiageKeisanHosiki(basicInfoData.M_ZaiBasicInfo(0).ShohizeiCalcMethodKbn)) Then
                 targetRowShinkokushoKani("TokureiYuko") = True
             Else
@@ -203,9 +203,9 @@ Partial Public Class ZaiShShohizeiCalcLogic
 
         '----項目番号34 項目番号35から項目番号38の上欄の項目のうち条件に該当するものひとつのみを転記(特例無有無)----
         If zaiDivideJudgementData.C_ZaiDivideJudgement(0).DateFrom < New Date(2023, 10, 1) Then
-            If (entyaryuEarlyShohizei IsNot Nothing AndAlso
-                Not IsUriageShohizeiSanshutsuTsumiageKeisanHosiki(entyaryuEarlyShohizei.ShohizeiCalcMethodKbn)) OrElse
-                (entyaryuEarlyShohizei Is Nothing AndAlso
+            If (komonsakiEarlyShohizeiInfoRow IsNot Nothing AndAlso
+                Not IsUriageShohizeiSanshutsuTsumiageKeisanHosiki(komonsakiEarlyShohizeiInfoRow.ShohizeiCalcMethodKbn)) OrElse
+                (komonsakiEarlyShohizeiInfoRow Is Nothing AndAlso
                  Not IsUriageShohizeiSanshutsuTsumiageKeisanHosiki(basicInfoData.M_ZaiBasicInfo(0).ShohizeiCalcMethodKbn)) Then
                 targetRowShinkokushoKani("TokureiMuko") = True
             Else
@@ -493,13 +493,13 @@ Partial Public Class ZaiShShohizeiCalcLogic
         Dim jimushoID As String = zaimuUserContext.JimushoID
         Dim naibuID As Integer = zaimuUserContext.Komonsaki.NaibuID
 
-        For Each TableNamezatsuShz10perKani As String In ZaiShKanniCalcData.GetVR051TableNames
-            If kanniData.Tables(TableNamezatsuShz10perKani).Rows.Count = 0 Then
-                AddNewRow(kanniData, TableNamezatsuShz10perKani, jimushoID, naibuID)
+        For Each TableNameShz10perKani As String In ZaiShKanniCalcData.GetVR051TableNames
+            If kanniData.Tables(TableNameShz10perKani).Rows.Count = 0 Then
+                AddNewRow(kanniData, TableNameShz10perKani, jimushoID, naibuID)
                 ' The VR051 return table uses its own name here, not
                 ' T_Shz10PerShinkokushoKani.
-                If "T_ShzVR051ShinkokushoKani".Equals(TableNamezatsuShz10perKani) Then
-                    Dim targetRowKanni As DataRow = kanniData.Tables(TableNamezatsuShz10perKani).Rows(0)
+                If "T_ShzVR051ShinkokushoKani".Equals(TableNameShz10perKani) Then
+                    Dim targetRowKanni As DataRow = kanniData.Tables(TableNameShz10perKani).Rows(0)
                     targetRowKanni("ShinkokushoSofuKbn") = True
                     targetRowKanni("NozeichiAddressInyoMotoKbn") = "0"
                     targetRowKanni("ShinkokushoKbn") = "1"
