@@ -60,7 +60,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
         '消費税用Dataset
         Dim shzZaimuLogic As Object
         Dim shzBaseDllNm As String
-        Dim romojiKbn As String
+        Dim zeiritsuKbn5 As String
 
         '間接事業者用
         'ユーザー情報取得のため2017/05/11追加
@@ -121,7 +121,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
         shzZaimuLogic = Nothing
 
         '３．　各種設定済　BasicInfoDataSetと会社マスタDataSetを各計算ロジックChildに渡す。
-        romojiKbn = GetZeiritsuKbn(userContext, zaiZeiritsuData, 5, False)
+        zeiritsuKbn5 = GetZeiritsuKbn(userContext, zaiZeiritsuData, 5, False)
 
         'ユーザ情報等の作成
         InitShzIppanData(shzUserContext, calcFroObjDs)
@@ -144,11 +144,11 @@ Partial Public Class ZaiShShohizeiCalcLogic
             Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                    "ZeikomiKingaku", _
                    KazeiUriageKazeiKbn, _
-                   romojiKbn) * 100 / 105, _
+                   zeiritsuKbn5) * 100 / 105, _
                    0) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                    "ZeinukiKingaku", _
                    KazeiUriageKazeiKbn, _
-                   romojiKbn)
+                   zeiritsuKbn5)
         ElseIf zaiBasicInfoData.M_ZaiBasicInfo(0).ShohizeiCalcMethodKbn.Equals("2") OrElse zaiBasicInfoData.M_ZaiBasicInfo(0).ShohizeiCalcMethodKbn.Equals("3") Then
             ' All three columns are summed first, then converted once and rounded down.
             ' Example: ZeinukiKingaku 10,000 with ZeigakuKingaku 500 gives 10,500 * 100 / 105
@@ -157,13 +157,13 @@ Partial Public Class ZaiShShohizeiCalcLogic
               Math.RoundDown((TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                   "ZeikomiKingaku", _
                   KazeiUriageKazeiKbn, _
-                  romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                  zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                   "ZeinukiKingaku", _
                   KazeiUriageKazeiKbn, _
-                  romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                  zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                   "ZeigakuKingaku", _
                   KazeiUriageKazeiKbn, _
-                  romojiKbn)) * 100 / 105, _
+                  zeiritsuKbn5)) * 100 / 105, _
                   0)
         End If
 
@@ -171,29 +171,29 @@ Partial Public Class ZaiShShohizeiCalcLogic
         fhyo2IppanRow("Fhyo2Kingaku1") = kijunKikanKazeiUriageGaku - Math.RoundDown((TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                                             "ZeikomiKingaku", _
                                                                                                             TaikaHenkanKazeiKbn, _
-                                                                                                            romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                                                                                                            zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                                                                                  "ZeinukiKingaku", _
                                                                                                                                                  TaikaHenkanKazeiKbn, _
-                                                                                                                                                 romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                                                                                                                                                 zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                                                                                                                  "ZeigakuKingaku", _
                                                                                                                                                                                  TaikaHenkanKazeiKbn, _
-                                                                                                                                                                                 romojiKbn)) * 100 / 105, _
+                                                                                                                                                                                 zeiritsuKbn5)) * 100 / 105, _
                                                                                                                                                        0)
         ' In row 1, set above, the returns always sum all three columns before applying
         ' 100/105, whatever the method code. They are rounded down once, after summing.
         fhyo2IppanRow("Fhyo2Kingaku1Kbn") = True
 
         '[売上の返還等の対価に係る消費税]
-        fhyo2IppanRow("Fhyo2Kingaku2") = CDec(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "SonotaKingakku", CStr(30), romojiKbn) - TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "SonotaKingakku", CStr(31), romojiKbn))
+        fhyo2IppanRow("Fhyo2Kingaku2") = CDec(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "SonotaKingakku", CStr(30), zeiritsuKbn5) - TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "SonotaKingakku", CStr(31), zeiritsuKbn5))
         '[中間申告分納める税額]
-        fhyo2IppanRow("Fhyo2Kingaku3") = (TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "SonotaKingakku", CStr(32), romojiKbn) - TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "SonotaKingakku", CStr(33), romojiKbn))
+        fhyo2IppanRow("Fhyo2Kingaku3") = (TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "SonotaKingakku", CStr(32), zeiritsuKbn5) - TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "SonotaKingakku", CStr(33), zeiritsuKbn5))
 
         '[貸倒回収に係る消費税額] Fhyo2Kingaku6,Fhyo2Kingaku6Tsuk
-        fhyo2IppanRow("Fhyo2Kingaku6") = (TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "SonotaKingakku", CStr(34), romojiKbn) - TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "SonotaKingakku", CStr(35), romojiKbn)) _
+        fhyo2IppanRow("Fhyo2Kingaku6") = (TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "SonotaKingakku", CStr(34), zeiritsuKbn5) - TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "SonotaKingakku", CStr(35), zeiritsuKbn5)) _
                                     + Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                            "SonotaKingakku", _
                                                            CStr(36), _
-                                                           romojiKbn) * 0.05D, 0)
+                                                           zeiritsuKbn5) * 0.05D, 0)
 
         '国税の控除対象仕入税額の計算
         '消費税申告書一般用からセットコピー
@@ -209,23 +209,23 @@ Partial Public Class ZaiShShohizeiCalcLogic
         fhyo2IppanRow("Fhyo2Kingaku8") = (TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                       "ZeikomiKingaku", _
                                                       KazeiShiireKazeiKbn, _
-                                                      romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                                                      zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                            "ZeinukiKingaku", _
                                                                                            KazeiShiireKazeiKbn, _
-                                                                                           romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                                                                                           zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                                                                 "ZeigakuKingaku", _
                                                                                                                                 KazeiShiireKazeiKbn, _
-                                                                                                                                romojiKbn)) _
+                                                                                                                                zeiritsuKbn5)) _
                                                   - (TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                              "ZeikomiKingaku", _
                                                                              TaikaHenkanKazeiHikazeiKazeiKbn, _
-                                                                             romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                                                                             zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                                                   "ZeinukiKingaku", _
                                                                                                                   TaikaHenkanKazeiHikazeiKazeiKbn, _
-                                                                                                                  romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                                                                                                                  zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                                                                                        "ZeigakuKingaku", _
                                                                                                                                                        TaikaHenkanKazeiHikazeiKazeiKbn, _
-                                                                                                                                                       romojiKbn))
+                                                                                                                                                       zeiritsuKbn5))
         fhyo2IppanRow("Fhyo2Kingaku8Kbn") = True
         '2016/01/16 標準率７・６・軽減４に対応 -------------------start-----------------------------
         '^[課税売上対応分の控除対象仕入税額等]Fhyo2Kingaku9,Fhyo2Kingaku9Tsuk
@@ -234,20 +234,20 @@ Partial Public Class ZaiShShohizeiCalcLogic
             fhyo2IppanRow("Fhyo2Kingaku9") = Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                     "ZeikomiKingaku", _
                                                     KazeiShiireKazeiKbn, _
-                                                    romojiKbn) * 4 / 105 _
+                                                    zeiritsuKbn5) * 4 / 105 _
                                                  + Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                     "ZeigakuKingaku", _
                                                     KazeiShiireKazeiKbn, _
-                                                    romojiKbn), 0) * 0.8D, _
+                                                    zeiritsuKbn5), 0) * 0.8D, _
                                                  0) _
                                              - Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                     "ZeikomiKingaku", _
                                                     TaikaHenkanKazeiHikazeiKazeiKbn, _
-                                                    romojiKbn) * 4 / 105 _
+                                                    zeiritsuKbn5) * 4 / 105 _
                                                  + Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                     "ZeigakuKingaku", _
                                                     TaikaHenkanKazeiHikazeiKazeiKbn, _
-                                                    romojiKbn), 0) * 0.8D, _
+                                                    zeiritsuKbn5), 0) * 0.8D, _
                                                   0)
 
             ' Same form as row 9 above. It takes 4/105 of ZeikomiKingaku plus 0.8 of the
@@ -258,11 +258,11 @@ Partial Public Class ZaiShShohizeiCalcLogic
             fhyo2IppanRow("Fhyo2Kingaku11") = Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeikomiKingaku", _
                                                      TanaoroshiShisanChoseiKazeiKbn, _
-                                                     romojiKbn) * 4 / 105 _
+                                                     zeiritsuKbn5) * 4 / 105 _
                                                   + Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                     "ZeigakuKingaku", _
                                                     TanaoroshiShisanChoseiKazeiKbn, _
-                                                    romojiKbn), 0) * 0.8D, _
+                                                    zeiritsuKbn5), 0) * 0.8D, _
                                                   0)
 
         ElseIf zaiBasicInfoData.M_ZaiBasicInfo(0).ShohizeiCalcMethodKbn.Equals("1") OrElse zaiBasicInfoData.M_ZaiBasicInfo(0).ShohizeiCalcMethodKbn.Equals("2") Then
@@ -270,24 +270,24 @@ Partial Public Class ZaiShShohizeiCalcLogic
             fhyo2IppanRow("Fhyo2Kingaku9") = Math.RoundDown(CDec((TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeikomiKingaku", _
                                                      KazeiShiireKazeiKbn, _
-                                                     romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                                                     zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                           "ZeinukiKingaku", _
                                                                                           KazeiShiireKazeiKbn, _
-                                                                                          romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                                                                                          zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                                                                "ZeigakuKingaku", _
                                                                                                                                KazeiShiireKazeiKbn, _
-                                                                                                                               romojiKbn)) * 4 / 105), _
+                                                                                                                               zeiritsuKbn5)) * 4 / 105), _
                                                    0) _
                                              - Math.RoundDown(CDec((TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeikomiKingaku", _
                                                      TaikaHenkanKazeiHikazeiKazeiKbn, _
-                                                     romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                                                     zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                           "ZeinukiKingaku", _
                                                                                           TaikaHenkanKazeiHikazeiKazeiKbn, _
-                                                                                          romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                                                                                          zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                                                                "ZeigakuKingaku", _
                                                                                                                                TaikaHenkanKazeiHikazeiKazeiKbn, _
-                                                                                                                               romojiKbn)) * 4 / 105), _
+                                                                                                                               zeiritsuKbn5)) * 4 / 105), _
                                                    0)
             ' In methods "1" and "2" all three columns are summed before applying 4/105, so
             ' here ZeigakuKingaku is scaled by 4/105 rather than by 0.8. Row 9 above uses the
@@ -296,13 +296,13 @@ Partial Public Class ZaiShShohizeiCalcLogic
             fhyo2IppanRow("Fhyo2Kingaku11") = Math.RoundDown(CDec((TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeikomiKingaku", _
                                                      TanaoroshiShisanChoseiKazeiKbn, _
-                                                     romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                                                     zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                           "ZeinukiKingaku", _
                                                                                           TanaoroshiShisanChoseiKazeiKbn, _
-                                                                                          romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                                                                                          zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                                                                "ZeigakuKingaku", _
                                                                                                                                TanaoroshiShisanChoseiKazeiKbn, _
-                                                                                                                               romojiKbn)) * 4 / 105), _
+                                                                                                                               zeiritsuKbn5)) * 4 / 105), _
                                                    0)
         End If
 
@@ -322,17 +322,17 @@ Partial Public Class ZaiShShohizeiCalcLogic
         fhyo2IppanRow("Fhyo2Kingaku10") = Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                 "ZeigakuKingaku", _
                                                                                 KazeiKamotsuKazeiKbn, _
-                                                                                romojiKbn) * 0.8D, _
+                                                                                zeiritsuKbn5) * 0.8D, _
                                                                             0) _
                                                + Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                   "ZeikomiKingaku", _
                                                                                   KazeiKamotsuKazeiKbn, _
-                                                                                  romojiKbn) * 4 / 105, _
+                                                                                  zeiritsuKbn5) * 4 / 105, _
                                                                        0) _
                                                + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                 "ZeigakuKingaku", _
                                                                                 KazeiKamotsuKokuzeiKazeiKbn, _
-                                                                                romojiKbn)
+                                                                                zeiritsuKbn5)
 
         '2016/01/16 標準率７・６・軽減４に対応 --------------------end------------------------------
         If kokuzeiTaisho <> 0 Then
@@ -394,44 +394,44 @@ Partial Public Class ZaiShShohizeiCalcLogic
             fhyo2IppanRow("Fhyo2Kingaku14") = Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeikomiKingaku", _
                                                      CStr(40), _
-                                                     romojiKbn) * 4 / 105 _
+                                                     zeiritsuKbn5) * 4 / 105 _
                                                    + Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeigakuKingaku", _
                                                      CStr(40), _
-                                                     romojiKbn), 0) * 0.8D, _
+                                                     zeiritsuKbn5), 0) * 0.8D, _
                                                    0) _
                                                - Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeikomiKingaku", _
                                                      CStr(41), _
-                                                     romojiKbn) * 4 / 105 _
+                                                     zeiritsuKbn5) * 4 / 105 _
                                                    + Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeigakuKingaku", _
                                                      CStr(41), _
-                                                     romojiKbn), 0) * 0.8D, _
+                                                     zeiritsuKbn5), 0) * 0.8D, _
                                                    0) _
                                                + Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeikomiKingaku", _
                                                      CStr(45), _
-                                                     romojiKbn) * 4 / 105, _
+                                                     zeiritsuKbn5) * 4 / 105, _
                                                    0) _
                                                + Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeigakuKingaku", _
                                                      CStr(45), _
-                                                     romojiKbn) * 0.8D, _
+                                                     zeiritsuKbn5) * 0.8D, _
                                                    0) _
                                                + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeigakuKingaku", _
                                                      CStr(46), _
-                                                     romojiKbn) _
+                                                     zeiritsuKbn5) _
                                                + Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeikomiKingaku", _
                                                      CStr(74), _
-                                                     romojiKbn) * 4 / 105, _
+                                                     zeiritsuKbn5) * 4 / 105, _
                                                    0) _
                                                + Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeigakuKingaku", _
                                                      CStr(74), _
-                                                     romojiKbn) * 0.8D, _
+                                                     zeiritsuKbn5) * 0.8D, _
                                                    0)
             ' Row 15 mirrors row 14, with codes 60, 61, 65, 66 and 76 in place of 40, 41, 45,
             ' 46 and 74, so a change to one list belongs in the other. Codes 60 and 61 are
@@ -440,44 +440,44 @@ Partial Public Class ZaiShShohizeiCalcLogic
             fhyo2IppanRow("Fhyo2Kingaku15") = Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeikomiKingaku", _
                                                      CStr(60), _
-                                                     romojiKbn) * 4 / 105 _
+                                                     zeiritsuKbn5) * 4 / 105 _
                                                    + Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeigakuKingaku", _
                                                      CStr(60), _
-                                                     romojiKbn), 0) * 0.8D, _
+                                                     zeiritsuKbn5), 0) * 0.8D, _
                                                    0) _
                                                - Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeikomiKingaku", _
                                                      CStr(61), _
-                                                     romojiKbn) * 4 / 105 _
+                                                     zeiritsuKbn5) * 4 / 105 _
                                                    + Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeigakuKingaku", _
                                                      CStr(61), _
-                                                     romojiKbn), 0) * 0.8D, _
+                                                     zeiritsuKbn5), 0) * 0.8D, _
                                                    0) _
                                                + Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeikomiKingaku", _
                                                      CStr(65), _
-                                                     romojiKbn) * 4 / 105, _
+                                                     zeiritsuKbn5) * 4 / 105, _
                                                    0) _
                                                + Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeigakuKingaku", _
                                                      CStr(65), _
-                                                     romojiKbn) * 0.8D, _
+                                                     zeiritsuKbn5) * 0.8D, _
                                                    0) _
                                                + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeigakuKingaku", _
                                                      CStr(66), _
-                                                     romojiKbn) _
+                                                     zeiritsuKbn5) _
                                                + Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeikomiKingaku", _
                                                      CStr(76), _
-                                                     romojiKbn) * 4 / 105, _
+                                                     zeiritsuKbn5) * 4 / 105, _
                                                    0) _
                                                + Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeigakuKingaku", _
                                                      CStr(76), _
-                                                     romojiKbn) * 0.8D, _
+                                                     zeiritsuKbn5) * 0.8D, _
                                                    0)
 
         ElseIf zaiBasicInfoData.M_ZaiBasicInfo(0).ShohizeiCalcMethodKbn.Equals("1") OrElse zaiBasicInfoData.M_ZaiBasicInfo(0).ShohizeiCalcMethodKbn.Equals("2") Then
@@ -485,49 +485,49 @@ Partial Public Class ZaiShShohizeiCalcLogic
             fhyo2IppanRow("Fhyo2Kingaku14") = Math.RoundDown((TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeikomiKingaku", _
                                                      CStr(40), _
-                                                     romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                                                     zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                          "ZeinukiKingaku", _
                                                                                          CStr(40), _
-                                                                                         romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                                                                                         zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                                                              "ZeigakuKingaku", _
                                                                                                                              CStr(40), _
-                                                                                                                             romojiKbn)) * 4 / 105, _
+                                                                                                                             zeiritsuKbn5)) * 4 / 105, _
                                                    0) _
                                                - Math.RoundDown((TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeikomiKingaku", _
                                                      CStr(41), _
-                                                     romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                                                     zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                          "ZeinukiKingaku", _
                                                                                          CStr(41), _
-                                                                                         romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                                                                                         zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                                                              "ZeigakuKingaku", _
                                                                                                                              CStr(41), _
-                                                                                                                             romojiKbn)) * 4 / 105, _
+                                                                                                                             zeiritsuKbn5)) * 4 / 105, _
                                                    0) _
                                                + Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeikomiKingaku", _
                                                      CStr(45), _
-                                                     romojiKbn) * 4 / 105, _
+                                                     zeiritsuKbn5) * 4 / 105, _
                                                    0) _
                                                + Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeigakuKingaku", _
                                                      CStr(45), _
-                                                     romojiKbn) * 0.8D, _
+                                                     zeiritsuKbn5) * 0.8D, _
                                                    0) _
                                                + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                          "ZeigakuKingaku", _
                                                                          CStr(46), _
-                                                                         romojiKbn) _
+                                                                         zeiritsuKbn5) _
                                                + Math.RoundDown((TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeikomiKingaku", _
                                                      CStr(74), _
-                                                     romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                                                     zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                          "ZeinukiKingaku", _
                                                                                          CStr(74), _
-                                                                                         romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                                                                                         zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                                                              "ZeigakuKingaku", _
                                                                                                                              CStr(74), _
-                                                                                                                             romojiKbn)) * 4 / 105, _
+                                                                                                                             zeiritsuKbn5)) * 4 / 105, _
                                                    0)
             ' The same mirror holds for methods "1" and "2". Codes 60, 61 and 76 sum all three
             ' columns before 4/105, while code 65 still splits into 4/105 and 0.8, and code 66
@@ -535,62 +535,62 @@ Partial Public Class ZaiShShohizeiCalcLogic
             fhyo2IppanRow("Fhyo2Kingaku15") = Math.RoundDown((TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeikomiKingaku", _
                                                      CStr(60), _
-                                                     romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                                                     zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                          "ZeinukiKingaku", _
                                                                                          CStr(60), _
-                                                                                         romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                                                                                         zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                                                              "ZeigakuKingaku", _
                                                                                                                              CStr(60), _
-                                                                                                                             romojiKbn)) * 4 / 105, _
+                                                                                                                             zeiritsuKbn5)) * 4 / 105, _
                                                    0) _
                                                - Math.RoundDown((TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeikomiKingaku", _
                                                      CStr(61), _
-                                                     romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                                                     zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                          "ZeinukiKingaku", _
                                                                                          CStr(61), _
-                                                                                         romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                                                                                         zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                                                              "ZeigakuKingaku", _
                                                                                                                              CStr(61), _
-                                                                                                                             romojiKbn)) * 4 / 105, _
+                                                                                                                             zeiritsuKbn5)) * 4 / 105, _
                                                    0) _
                                                + Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeikomiKingaku", _
                                                      CStr(65), _
-                                                     romojiKbn) * 4 / 105, _
+                                                     zeiritsuKbn5) * 4 / 105, _
                                                    0) _
                                                + Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeigakuKingaku", _
                                                      CStr(65), _
-                                                     romojiKbn) * 0.8D, _
+                                                     zeiritsuKbn5) * 0.8D, _
                                                    0) _
                                                + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeigakuKingaku", _
                                                      CStr(66), _
-                                                     romojiKbn) _
+                                                     zeiritsuKbn5) _
                                                + Math.RoundDown((TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                      "ZeikomiKingaku", _
                                                      CStr(76), _
-                                                     romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                                                     zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                          "ZeinukiKingaku", _
                                                                                          CStr(76), _
-                                                                                         romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                                                                                         zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                                                              "ZeigakuKingaku", _
                                                                                                                              CStr(76), _
-                                                                                                                             romojiKbn)) * 4 / 105, _
+                                                                                                                             zeiritsuKbn5)) * 4 / 105, _
                                                    0)
         End If
         '^[控除対象仕入税額]
         fhyo2IppanRow("Fhyo2Kingaku22") = Math.RoundDown((TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                 "ZeikomiKingaku", _
                                                 CStr(37), _
-                                                romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                                                zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                      "ZeinukiKingaku", _
                                                                                      CStr(37), _
-                                                                                     romojiKbn) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
+                                                                                     zeiritsuKbn5) + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, _
                                                                                                                           "ZeigakuKingaku", _
                                                                                                                           CStr(37), _
-                                                                                                                          romojiKbn)) * 4 / 105, _
+                                                                                                                          zeiritsuKbn5)) * 4 / 105, _
                                             0)
         '2016/01/16 標準率７・６・軽減４に対応 --------------------end------------------------------
 
@@ -602,8 +602,8 @@ Partial Public Class ZaiShShohizeiCalcLogic
         If zaiBasicInfoData.M_ZaiBasicInfo(0).ShohizeiCalcMethodKbn.Equals("0") OrElse zaiBasicInfoData.M_ZaiBasicInfo(0).ShohizeiCalcMethodKbn.Equals("1") Then
 
             '1円単位四捨五入のため、切捨てが使用
-            shinkokushoIppanRow("IppanKingaku1") = Math.RoundDown(Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", KazeiUriageKazeiKbn, romojiKbn) * 100 / 105, 0) _
-                                                                  + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeinukiKingaku", KazeiUriageKazeiKbn, romojiKbn), _
+            shinkokushoIppanRow("IppanKingaku1") = Math.RoundDown(Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", KazeiUriageKazeiKbn, zeiritsuKbn5) * 100 / 105, 0) _
+                                                                  + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeinukiKingaku", KazeiUriageKazeiKbn, zeiritsuKbn5), _
                                                                   -3)
 
 
@@ -612,8 +612,8 @@ Partial Public Class ZaiShShohizeiCalcLogic
             ' ZeinukiKingaku does not enter the tax. Example: ZeikomiKingaku 10,500,000 gives
             ' 10,000,000 * 0.04 = 400,000, and ZeigakuKingaku 500,000 adds 400,000, for
             ' 800,000.
-            shinkokushoIppanRow("IppanKingaku2") = Math.RoundDown(Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", KazeiUriageKazeiKbn, romojiKbn) * 100 / 105, -3) * 0.04D, 0) _
-                                               + Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeigakuKingaku", KazeiUriageKazeiKbn, romojiKbn) * 0.8D, 0)
+            shinkokushoIppanRow("IppanKingaku2") = Math.RoundDown(Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", KazeiUriageKazeiKbn, zeiritsuKbn5) * 100 / 105, -3) * 0.04D, 0) _
+                                               + Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeigakuKingaku", KazeiUriageKazeiKbn, zeiritsuKbn5) * 0.8D, 0)
             ' These three flags take the opposite values in the other branch, so change each
             ' pair together.
             shinkokushoIppanRow("IppanKingaku2Kbn") = True
@@ -622,9 +622,9 @@ Partial Public Class ZaiShShohizeiCalcLogic
             '2016/01/16 標準率７・６・軽減４に対応 -------------------start-----------------------------
         ElseIf zaiBasicInfoData.M_ZaiBasicInfo(0).ShohizeiCalcMethodKbn.Equals("2") OrElse zaiBasicInfoData.M_ZaiBasicInfo(0).ShohizeiCalcMethodKbn.Equals("3") Then
             '1円単位四捨五入のため、切捨てが使用
-            shinkokushoIppanRow("IppanKingaku1") = Math.RoundDown((TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", KazeiUriageKazeiKbn, romojiKbn) _
-                                                                  + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeinukiKingaku", KazeiUriageKazeiKbn, romojiKbn) _
-                                                                  + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeigakuKingaku", KazeiUriageKazeiKbn, romojiKbn)) * 100 / 105, -3)
+            shinkokushoIppanRow("IppanKingaku1") = Math.RoundDown((TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", KazeiUriageKazeiKbn, zeiritsuKbn5) _
+                                                                  + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeinukiKingaku", KazeiUriageKazeiKbn, zeiritsuKbn5) _
+                                                                  + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeigakuKingaku", KazeiUriageKazeiKbn, zeiritsuKbn5)) * 100 / 105, -3)
 
             ' Relies on IppanKingaku1 having been written just above. Example: 12,345,000 *
             ' 0.04 = 493,800.
@@ -641,20 +641,20 @@ Partial Public Class ZaiShShohizeiCalcLogic
         shinkokushoIppanRow("IppanKingaku3Kbn") = False
         shinkokushoIppanRow("IppanKingaku4Kbn") = False
         '控除不足税額
-        shinkokushoIppanRow("IppanKingaku5") = Math.RoundDown((TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", TaikaHenkanKazeiKbn, romojiKbn) _
-                                                                       + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeinukiKingaku", TaikaHenkanKazeiKbn, romojiKbn) _
-                                                                       + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeigakuKingaku", TaikaHenkanKazeiKbn, romojiKbn)) * 4 / 105, 0)
+        shinkokushoIppanRow("IppanKingaku5") = Math.RoundDown((TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", TaikaHenkanKazeiKbn, zeiritsuKbn5) _
+                                                                       + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeinukiKingaku", TaikaHenkanKazeiKbn, zeiritsuKbn5) _
+                                                                       + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeigakuKingaku", TaikaHenkanKazeiKbn, zeiritsuKbn5)) * 4 / 105, 0)
         '貸倒回収額
-        shinkokushoIppanRow("IppanKingaku6") = Math.RoundDown((TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", CStr(70), romojiKbn) _
-                                                                       + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeinukiKingaku", CStr(70), romojiKbn) _
-                                                                       + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeigakuKingaku", CStr(70), romojiKbn)) * 4 / 105, 0)
+        shinkokushoIppanRow("IppanKingaku6") = Math.RoundDown((TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", CStr(70), zeiritsuKbn5) _
+                                                                       + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeinukiKingaku", CStr(70), zeiritsuKbn5) _
+                                                                       + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeigakuKingaku", CStr(70), zeiritsuKbn5)) * 4 / 105, 0)
         '納付税額
-        shinkokushoIppanRow("IppanKingaku10") = TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "SonotaKingakku", CStr(81), romojiKbn)
+        shinkokushoIppanRow("IppanKingaku10") = TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "SonotaKingakku", CStr(81), zeiritsuKbn5)
         '還付税額
         shinkokushoIppanRow("IppanKingaku15Kbn") = False
         shinkokushoIppanRow("IppanKingaku16Kbn") = False
         '差引の納付税額、還付税額
-        shinkokushoIppanRow("IppanKingaku21") = TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "SonotaKingakku", CStr(82), romojiKbn)
+        shinkokushoIppanRow("IppanKingaku21") = TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "SonotaKingakku", CStr(82), zeiritsuKbn5)
 
         If kokuzeiTaisho <> 0 Then
             waribikiRate = tsuusokuFutanKingaku / kokuzeiTaisho
@@ -755,12 +755,12 @@ Partial Public Class ZaiShShohizeiCalcLogic
         If isZeigakuOutput = True AndAlso cmmKomonsakiInfoData.M_CmmKomonsakiInfo(0).KazeiKbn = "0" Then
 
             shohizeiCalcData.Fhyo2IppanDs.Tables("T_ShzFhyo2Ippan").Rows(0).Item("Fhyo2Kingaku1") = _
-                    TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", KazeiUriageKazeiKbn, romojiKbn) _
-                    + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeinukiKingaku", KazeiUriageKazeiKbn, romojiKbn) _
-                    + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeigakuKingaku", KazeiUriageKazeiKbn, romojiKbn) _
-                    - TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", TaikaHenkanKazeiKbn, romojiKbn) _
-                    - TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeinukiKingaku", TaikaHenkanKazeiKbn, romojiKbn) _
-                    - TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeigakuKingaku", TaikaHenkanKazeiKbn, romojiKbn)
+                    TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", KazeiUriageKazeiKbn, zeiritsuKbn5) _
+                    + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeinukiKingaku", KazeiUriageKazeiKbn, zeiritsuKbn5) _
+                    + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeigakuKingaku", KazeiUriageKazeiKbn, zeiritsuKbn5) _
+                    - TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", TaikaHenkanKazeiKbn, zeiritsuKbn5) _
+                    - TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeinukiKingaku", TaikaHenkanKazeiKbn, zeiritsuKbn5) _
+                    - TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeigakuKingaku", TaikaHenkanKazeiKbn, zeiritsuKbn5)
 
         End If
 
