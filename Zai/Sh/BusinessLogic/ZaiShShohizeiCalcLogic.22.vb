@@ -60,11 +60,11 @@ Partial Public Class ZaiShShohizeiCalcLogic
 
         ' The assembly name carries SubSystemVersion, so the loaded ShzZaimuLogic and
         ' ShzCommonLogic match the version in shzUserContext, not in userContext.
-        Dim ippanhanbaiLogicName As String = $"Shz.BusinessLogic{shzUserContext.SubSystemVersion}.dll"
+        Dim shzBaseDllNm As String = $"Shz.BusinessLogic{shzUserContext.SubSystemVersion}.dll"
 
         Dim obj As Object
 
-        obj = InstanceUtil.CreateInstance(ippanhanbaiLogicName, "ShzZaimuLogic")
+        obj = InstanceUtil.CreateInstance(shzBaseDllNm, "ShzZaimuLogic")
         Dim shzTableData As DataSet = CType(InstanceUtil.ExcuteInstanceMethod(obj, "GetShzTableIppan", shzUserContext), DataSet)
 
         ' The template's base rows are discarded and the caller's rows are merged in.
@@ -269,7 +269,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
         Dim kanpuHantei As Boolean = False
 
         Dim obj2 As Object
-        obj2 = InstanceUtil.CreateInstance(ippanhanbaiLogicName, "ShzCommonLogic")
+        obj2 = InstanceUtil.CreateInstance(shzBaseDllNm, "ShzCommonLogic")
         shzBaseRow("FuhyoYoshikiKbn") = "0"
         ' Is8Per5OkuOver is called twice on the same table set. The base row's FuhyoYoshikiKbn
         ' is "0" here and "1" at the second call, so each answer comes from a different form
@@ -1141,8 +1141,8 @@ Partial Public Class ZaiShShohizeiCalcLogic
         ' IppanAll.
         zaiShHonsokuCalcDs.ShzBaseDs.Merge(shzTableData.Tables(TableNameShzBase))
 
-        ippanhanbaiLogicName = $"Shz.DataAccess{shzUserContext.SubSystemVersion}.dll"
-        obj = InstanceUtil.CreateInstance(ippanhanbaiLogicName, "ShzCalcLogic")
+        shzBaseDllNm = $"Shz.DataAccess{shzUserContext.SubSystemVersion}.dll"
+        obj = InstanceUtil.CreateInstance(shzBaseDllNm, "ShzCalcLogic")
 
         Dim shzShanaiKingakuSet As DataSet
         shzShanaiKingakuSet = New DataSet
