@@ -305,9 +305,9 @@ Partial Public Class ZaiShShohizeiCalcLogic
         shzMethodParameter(7) = fhyo2Data.Item("Fhyo2Kingaku2")
         shzMethodParameter(8) = 0D
 
-        Dim kokusairenJunkaihi As Boolean = DirectCast(InstanceUtil.ExcuteInstanceMethod(shzDacCommonClass, "Check5OkuOver", shzMethodParameter), Boolean)
+        Dim is5okuOver As Boolean = DirectCast(InstanceUtil.ExcuteInstanceMethod(shzDacCommonClass, "Check5OkuOver", shzMethodParameter), Boolean)
 
-        If Not kokusairenJunkaihi Then
+        If Not is5okuOver Then
             If 0D < fhyo2Kingaku1to3 Then
                 If 0.95D <= fhyo2Kingaku1to6Rate OrElse fhyo2Kingaku1to6 <= 0D Then
                     fhyo2Sashihiki16SonotaKeisan = True
@@ -658,7 +658,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
         Dim fhyo22Sashihiki16SonotaKeisan As Boolean = False
 
         ' ReDim without Preserve gives a fresh nine-slot array. The second Check5OkuOver call gets
-        ' 1D and 2D from schedule 2-2 and overwrites kokusairenJunkaihi. The zeroing decision for
+        ' 1D and 2D from schedule 2-2 and overwrites is5okuOver. The zeroing decision for
         ' schedule 2 and the one for schedule 2-2 can therefore come out differently.
         ReDim shzMethodParameter(8)
         shzMethodParameter(0) = shzUserContext
@@ -671,12 +671,12 @@ Partial Public Class ZaiShShohizeiCalcLogic
         shzMethodParameter(7) = shzBaseV272Fhyo22.Item("Fhyo2_2Kingaku2D")
         shzMethodParameter(8) = 0D
 
-        kokusairenJunkaihi = DirectCast(InstanceUtil.ExcuteInstanceMethod(shzDacCommonClass, "Check5OkuOver", shzMethodParameter), Boolean)
+        is5okuOver = DirectCast(InstanceUtil.ExcuteInstanceMethod(shzDacCommonClass, "Check5OkuOver", shzMethodParameter), Boolean)
         ' The ShzDacCommon instance is not needed after this point. Its assembly name is reused
         ' below to create ShzCalcLogic.
         shzDacCommonClass = Nothing
 
-        If Not kokusairenJunkaihi Then
+        If Not is5okuOver Then
             If 0D < fhyo22Kingaku1to3 Then
                 If 0.95D <= fhyo22Kingaku1to6Rate OrElse fhyo22Kingaku1to6 <= 0D Then
                     fhyo22Sashihiki16SonotaKeisan = True
