@@ -993,10 +993,10 @@ Partial Public Class ZaiShShohizeiCalcLogic
                                                 + tmpAmount("4DA") _
                                                 + tmpAmount("5DA")
 
-        Dim KazeiUriageReturnMakua As Decimal = tmpAmount("6DA")
+        Dim YushutsuUriageKingaku As Decimal = tmpAmount("6DA")
 
         '全額控除判定
-        Dim isZengaku As Boolean = Me.IsZengakuKojo(shzUserContext, shinkokushoKbn, shinkokushoTable10Ippan, KazeiuriageTotalKingaku, KazeiUriageReturnMakua, kazeiUriageWariai, 0D)
+        Dim isZengaku As Boolean = Me.IsZengakuKojo(shzUserContext, shinkokushoKbn, shinkokushoTable10Ippan, KazeiuriageTotalKingaku, YushutsuUriageKingaku, kazeiUriageWariai, 0D)
 
         shinkokushoTable10Ippan = Nothing
 
