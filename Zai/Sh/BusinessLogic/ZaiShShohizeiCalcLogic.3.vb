@@ -919,11 +919,11 @@ Partial Public Class ZaiShShohizeiCalcLogic
         declSanshutsu = 0
         intMinGyouNo = 0
 
-        For Ishousu As Integer = 20 To 29
-            declSanshutsu = NullReplace.NDec(drGT(String.Format("Sanshutsu{0}", Ishousu)))
+        For intGyouNo As Integer = 20 To 29
+            declSanshutsu = NullReplace.NDec(drGT(String.Format("Sanshutsu{0}", intGyouNo)))
             If declMinKojoShouhizeigaku < declSanshutsu Then
                 declMinKojoShouhizeigaku = declSanshutsu
-                intMinGyouNo = Ishousu
+                intMinGyouNo = intGyouNo
             End If
         Next
 
