@@ -150,16 +150,16 @@ Partial Public Class ZaiShShohizeiCalcLogic
             End If
         End If
 
-        ' totaoKikan goes only to single rows in the before and after cases: "2" when both months
+        ' kessanKbn goes only to single rows in the before and after cases: "2" when both months
         ' are KessanTsuki, "1" when only toMonth is, otherwise "0". In split rows every part but
         ' the last gets "0", and the last gets "1" when toMonth is KessanTsuki, never "2".
-        Dim totaoKikan As String
+        Dim kessanKbn As String
         If fromMonth = KessanTsuki AndAlso toMonth = KessanTsuki Then                       '決算四半期かつ第4四半期
-            totaoKikan = "2"
+            kessanKbn = "2"
         ElseIf toMonth = KessanTsuki Then                                                   '第4四半期
-            totaoKikan = "1"
+            kessanKbn = "1"
         Else
-            totaoKikan = "0"
+            kessanKbn = "0"
         End If
 
         ' A period ending before TotaoDate gets one row. The early method is used only when
@@ -168,9 +168,9 @@ Partial Public Class ZaiShShohizeiCalcLogic
 
             ' 早期適用開始フラグありの場合は早期適用の課税区分
             If fEarlyShohizeiFlag = True Then
-                DivideJudgementWorkAddRow(DivideJudgementWork, 1, dateStart, dateEnd, totaoKikan, fEarlyShohizeiCalcMethodKbn, "0")
+                DivideJudgementWorkAddRow(DivideJudgementWork, 1, dateStart, dateEnd, kessanKbn, fEarlyShohizeiCalcMethodKbn, "0")
             Else
-                DivideJudgementWorkAddRow(DivideJudgementWork, 1, dateStart, dateEnd, totaoKikan, basicShohizeiCalcMethodKbn, "0")
+                DivideJudgementWorkAddRow(DivideJudgementWork, 1, dateStart, dateEnd, kessanKbn, basicShohizeiCalcMethodKbn, "0")
             End If
 
         End If
@@ -353,21 +353,21 @@ Partial Public Class ZaiShShohizeiCalcLogic
             If KazeiKuBunHanteiFirst = False Then '基本情報フラグ無し(旧判定)
                 '2024/05/31 課税区分（判定）0（一般，軽減）
                 If basicShohizeiCalcMethodKbn.Equals("0") Then
-                    DivideJudgementWorkAddRow(DivideJudgementWork, 1, dateStart, dateEnd, totaoKikan, "3", "0")
+                    DivideJudgementWorkAddRow(DivideJudgementWork, 1, dateStart, dateEnd, kessanKbn, "3", "0")
                 ElseIf basicShohizeiCalcMethodKbn.Equals("1") Then '課税区分（判定）1（一般のみ）
-                    DivideJudgementWorkAddRow(DivideJudgementWork, 1, dateStart, dateEnd, totaoKikan, "2", "0")
+                    DivideJudgementWorkAddRow(DivideJudgementWork, 1, dateStart, dateEnd, kessanKbn, "2", "0")
                 ElseIf basicShohizeiCalcMethodKbn.Equals("2") OrElse basicShohizeiCalcMethodKbn.Equals("3") Then
                     '課税区分（判定）2,3
-                    DivideJudgementWorkAddRow(DivideJudgementWork, 1, dateStart, dateEnd, totaoKikan, basicShohizeiCalcMethodKbn, "0")
+                    DivideJudgementWorkAddRow(DivideJudgementWork, 1, dateStart, dateEnd, kessanKbn, basicShohizeiCalcMethodKbn, "0")
 
                 End If
             ElseIf RegistrationDate <= dateStart Then '基本情報フラグ有り(新判定)
                 ' With registration on or before dateStart, the whole period is one
                 ' post-registration row, where "1" becomes "0".
                 If basicShohizeiCalcMethodKbn.Equals("1") Then
-                    DivideJudgementWorkAddRow(DivideJudgementWork, 1, dateStart, dateEnd, totaoKikan, "0", "0")
+                    DivideJudgementWorkAddRow(DivideJudgementWork, 1, dateStart, dateEnd, kessanKbn, "0", "0")
                 Else
-                    DivideJudgementWorkAddRow(DivideJudgementWork, 1, dateStart, dateEnd, totaoKikan, basicShohizeiCalcMethodKbn, "0")
+                    DivideJudgementWorkAddRow(DivideJudgementWork, 1, dateStart, dateEnd, kessanKbn, basicShohizeiCalcMethodKbn, "0")
                 End If
             End If
 
@@ -415,18 +415,18 @@ Partial Public Class ZaiShShohizeiCalcLogic
                 ' RegistrationDate at MinValue.
                 If fEarlyShohizeiFlag = True Then
                     If fEarlyShohizeiCalcMethodKbn.Equals("0") Then
-                        DivideJudgementWorkAddRow(DivideJudgementWork, 1, dateStart, dateEnd, totaoKikan, "3", "0")
+                        DivideJudgementWorkAddRow(DivideJudgementWork, 1, dateStart, dateEnd, kessanKbn, "3", "0")
                     ElseIf fEarlyShohizeiCalcMethodKbn.Equals("1") Then
-                        DivideJudgementWorkAddRow(DivideJudgementWork, 1, dateStart, dateEnd, totaoKikan, "2", "0")
+                        DivideJudgementWorkAddRow(DivideJudgementWork, 1, dateStart, dateEnd, kessanKbn, "2", "0")
                     ElseIf fEarlyShohizeiCalcMethodKbn.Equals("2") OrElse fEarlyShohizeiCalcMethodKbn.Equals("3") Then
-                        DivideJudgementWorkAddRow(DivideJudgementWork, 1, dateStart, dateEnd, totaoKikan, fEarlyShohizeiCalcMethodKbn, "0")
+                        DivideJudgementWorkAddRow(DivideJudgementWork, 1, dateStart, dateEnd, kessanKbn, fEarlyShohizeiCalcMethodKbn, "0")
                     End If
                 ElseIf basicShohizeiCalcMethodKbn.Equals("0") Then
-                    DivideJudgementWorkAddRow(DivideJudgementWork, 1, dateStart, dateEnd, totaoKikan, "3", "0")
+                    DivideJudgementWorkAddRow(DivideJudgementWork, 1, dateStart, dateEnd, kessanKbn, "3", "0")
                 ElseIf basicShohizeiCalcMethodKbn.Equals("1") Then
-                    DivideJudgementWorkAddRow(DivideJudgementWork, 1, dateStart, dateEnd, totaoKikan, "2", "0")
+                    DivideJudgementWorkAddRow(DivideJudgementWork, 1, dateStart, dateEnd, kessanKbn, "2", "0")
                 ElseIf basicShohizeiCalcMethodKbn.Equals("2") OrElse basicShohizeiCalcMethodKbn.Equals("3") Then
-                    DivideJudgementWorkAddRow(DivideJudgementWork, 1, dateStart, dateEnd, totaoKikan, basicShohizeiCalcMethodKbn, "0")
+                    DivideJudgementWorkAddRow(DivideJudgementWork, 1, dateStart, dateEnd, kessanKbn, basicShohizeiCalcMethodKbn, "0")
                 End If
             End If
         End If
