@@ -483,14 +483,14 @@ Partial Public Class ZaiShShohizeiCalcLogic
 
         ' This is the ratio handed on to RecalcKojoShohizeigaku. It is limited to 1, and set to 0
         ' when there are no positive taxable sales.
-        Dim kikanHanbaiyoFudousan As Decimal
+        Dim workKazeiUriageWariai As Decimal
 
         If jigyoKazeiUriagedaka <= 0 Then
-            kikanHanbaiyoFudousan = 0
+            workKazeiUriageWariai = 0
         Else
-            kikanHanbaiyoFudousan = kazeiuriageRitsu
-            If 1 < kikanHanbaiyoFudousan Then
-                kikanHanbaiyoFudousan = 1
+            workKazeiUriageWariai = kazeiuriageRitsu
+            If 1 < workKazeiUriageWariai Then
+                workKazeiUriageWariai = 1
             End If
         End If
 
@@ -541,7 +541,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
 
             RecalcKojoShohizeigaku(dtZeirituKbn,
                                    zengakuKojoKbn,
-                                   kikanHanbaiyoFudousan,
+                                   workKazeiUriageWariai,
                                    zaiShohizeiUchiwakeData.CZaiKazeiShiireKamotsuInfoData,
                                    zaiShohizeiUchiwakeData.CZaiShohizeiUchiwakeInfoData(0),
                                    kojoUchiwakeInfo,
