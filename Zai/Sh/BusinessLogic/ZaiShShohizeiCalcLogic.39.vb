@@ -540,8 +540,8 @@ Partial Public Class ZaiShShohizeiCalcLogic
         Next
 
         '消費税内訳データの行計の計算
-        Dim deathTotalPercent As Decimal = 0
-        Dim deathTotalKani As Decimal = 0
+        Dim hiKazeiUriageGokei As Decimal = 0
+        Dim yukashokenJyotoGokei As Decimal = 0
         Dim index As Integer
 
         ' Goes by index over the live table. No rows are added or removed inside this loop, so the
@@ -639,13 +639,13 @@ Partial Public Class ZaiShShohizeiCalcLogic
             '非課税売上は中計行を作成しないのでここで計算
             '
             If ShohizeiUchiwakeInfoDs.C_ZaiShohizeiUchiwakeInfo(index).KamokuKbn = "0" Then
-                ' deathTotalPercent and deathTotalKani take the KamokuKbn '0' amounts before the
+                ' hiKazeiUriageGokei and yukashokenJyotoGokei take the KamokuKbn '0' amounts before the
                 ' 5% securities share is added to HiKazeiUriage at the end of this loop body. The
                 ' footer total then takes 5% once, on the summed securities amount. Rounding once
                 ' on the sum can differ from adding per-row results: two rows of 30 give 1 + 1 = 2
                 ' when rounded per row, but 60 × 0.05 = 3 on the total.
-                deathTotalPercent += ShohizeiUchiwakeInfoDs.C_ZaiShohizeiUchiwakeInfo(index).HiKazeiUriage
-                deathTotalKani += ShohizeiUchiwakeInfoDs.C_ZaiShohizeiUchiwakeInfo(index).YukashokenJyoto
+                hiKazeiUriageGokei += ShohizeiUchiwakeInfoDs.C_ZaiShohizeiUchiwakeInfo(index).HiKazeiUriage
+                yukashokenJyotoGokei += ShohizeiUchiwakeInfoDs.C_ZaiShohizeiUchiwakeInfo(index).YukashokenJyoto
             End If
 
             '有価証券譲渡の5%を非課税売上に加算
@@ -654,16 +654,16 @@ Partial Public Class ZaiShShohizeiCalcLogic
 
         '科目ごとの合計金額
         Dim TotalGoukeiDataRows As CZaiShohizeiUchiwakeInfoData.C_ZaiShohizeiUchiwakeInfoRow()
-        Dim HidenCount As Decimal = 0
+        Dim kamokuTotalKingaku As Decimal = 0
 
         ' Only IDs 0 to 15 are collapsed this way; rows of ID 50 and up keep their own
         ' TotalKingaku. This runs before the subtotal rows are added, so those rows never join a
         ' group.
         For UchiID As Integer = 0 To 15
             TotalGoukeiDataRows = CType(ShohizeiUchiwakeInfoDs.C_ZaiShohizeiUchiwakeInfo.Select(String.Format("ShohizeiUchiwakeID = {0}", UchiID), "KamokuNaibuID, KamokuKbn, HojoNaibuID, ZeiritsuKbn"), CZaiShohizeiUchiwakeInfoData.C_ZaiShohizeiUchiwakeInfoRow())
-            HidenCount = 0
+            kamokuTotalKingaku = 0
             For i As Int32 = 0 To TotalGoukeiDataRows.Length - 1
-                HidenCount += TotalGoukeiDataRows(i).TotalKingaku
+                kamokuTotalKingaku += TotalGoukeiDataRows(i).TotalKingaku
                 ' Rows come sorted by KamokuNaibuID, KamokuKbn, HojoNaibuID and ZeiritsuKbn, so
                 ' rows sharing the first three sit next to each other. While the next row belongs
                 ' to the same group, the running sum carries on and nothing is written. At the
@@ -677,8 +677,8 @@ Partial Public Class ZaiShShohizeiCalcLogic
                         Continue For
                     End If
                 End If
-                TotalGoukeiDataRows(i).TotalKingaku = HidenCount
-                HidenCount = 0
+                TotalGoukeiDataRows(i).TotalKingaku = kamokuTotalKingaku
+                kamokuTotalKingaku = 0
             Next
         Next
 
@@ -686,9 +686,9 @@ Partial Public Class ZaiShShohizeiCalcLogic
         '税率区分の一覧を作成する
         '
         Dim shohizeiJyushinggouSansyutsu As New List(Of String)
-        Dim deathMapPercent As New Dictionary(Of String, Decimal)
-        Dim deathMapKani As New Dictionary(Of String, Decimal)
-        Dim deathMapKaribarai As New Dictionary(Of String, Boolean)
+        Dim listZeiritsu As New Dictionary(Of String, Decimal)
+        Dim listNationalTexRate As New Dictionary(Of String, Decimal)
+        Dim listIsReducedTax As New Dictionary(Of String, Boolean)
 
         Dim shohizeiJyushinggouDt As DataView = ShohizeiUchiwakeInfoDs.C_ZaiShohizeiUchiwakeInfo.DefaultView
         ' Setting RowFilter and Sort on DefaultView changes the table's shared default view from
@@ -707,9 +707,9 @@ Partial Public Class ZaiShShohizeiCalcLogic
             ' Dictionary.Add throws ArgumentException. So every rate code must carry exactly one
             ' rate set across all rows. The list order follows the Sort on ZeiritsuKbn, which is
             ' also a text sort.
-            deathMapPercent.Add(dr("ZeiritsuKbn").ToString(), CDec(dr("Zeiritsu")))
-            deathMapKani.Add(dr("ZeiritsuKbn").ToString(), CDec(dr("NationalTexRate")))
-            deathMapKaribarai.Add(dr("ZeiritsuKbn").ToString(), NBool(dr("IsReducedTax")))
+            listZeiritsu.Add(dr("ZeiritsuKbn").ToString(), CDec(dr("Zeiritsu")))
+            listNationalTexRate.Add(dr("ZeiritsuKbn").ToString(), CDec(dr("NationalTexRate")))
+            listIsReducedTax.Add(dr("ZeiritsuKbn").ToString(), NBool(dr("IsReducedTax")))
         Next
 
         '
@@ -824,7 +824,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
                     ' Computed per rate before the ID 0 row is read, and stored in
                     ' TokuteiKazeiShiire afterwards, replacing whatever that row held from the
                     ' subtotal sum. It is added to the base before the base is rounded down.
-                    Dim tokuteiKazeiShiireGaku As Decimal = GetTokuteiKazeiShiireGaku(False, zeiritsuKbn, ShohizeiUchiwakeInfoDs, kazeiWariai, cmmKomonsakiInfoData, deathMapKaribarai)
+                    Dim tokuteiKazeiShiireGaku As Decimal = GetTokuteiKazeiShiireGaku(False, zeiritsuKbn, ShohizeiUchiwakeInfoDs, kazeiWariai, cmmKomonsakiInfoData, listIsReducedTax)
                     Dim rows As CZaiShohizeiUchiwakeInfoData.C_ZaiShohizeiUchiwakeInfoRow() = SelectShohizeiUchiwakeRow(ShohizeiUchiwakeInfoDs, CStr(0), zeiritsuKbn)
                     If rows.Length <> 0 Then
                         ' Net, tax and inclusive amounts are all divided out together as if
@@ -839,7 +839,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
                 Next
             ElseIf zaiBasicInfoData.M_ZaiBasicInfo(0).DirectDebitKbn.Equals("1") OrElse zaiBasicInfoData.M_ZaiBasicInfo(0).DirectDebitKbn.Equals("2") Then
                 For Each zeiritsuKbn As String In shohizeiJyushinggouSansyutsu
-                    Dim tokuteiKazeiShiireGaku As Decimal = GetTokuteiKazeiShiireGaku(False, zeiritsuKbn, ShohizeiUchiwakeInfoDs, kazeiWariai, cmmKomonsakiInfoData, deathMapKaribarai)
+                    Dim tokuteiKazeiShiireGaku As Decimal = GetTokuteiKazeiShiireGaku(False, zeiritsuKbn, ShohizeiUchiwakeInfoDs, kazeiWariai, cmmKomonsakiInfoData, listIsReducedTax)
                     Dim rows As CZaiShohizeiUchiwakeInfoData.C_ZaiShohizeiUchiwakeInfoRow() = SelectShohizeiUchiwakeRow(ShohizeiUchiwakeInfoDs, CStr(0), zeiritsuKbn)
                     If rows.Length <> 0 Then
                         rows(0).ZeinukiKingaku = RoundDown((rows(0).ZeinukiTorihikiKingaku + rows(0).ZeinukiTorihikiShohizei + rows(0).ZeikomiTorihikiKingaku + rows(0).ZeikomiTorihikiFurikaeShohizei) * 100 / (rows(0).Zeiritsu + 100), 0)
@@ -852,7 +852,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
         ElseIf zaiDivideJudgementDataRow.ShohizeiShoriHoho.Equals("0") OrElse zaiDivideJudgementDataRow.ShohizeiShoriHoho.Equals("1") Then
             If zaiBasicInfoData.M_ZaiBasicInfo(0).DirectDebitKbn.Equals("0") Then
                 For Each zeiritsuKbn As String In shohizeiJyushinggouSansyutsu
-                    Dim tokuteiKazeiShiireGaku As Decimal = GetTokuteiKazeiShiireGaku(False, zeiritsuKbn, ShohizeiUchiwakeInfoDs, kazeiWariai, cmmKomonsakiInfoData, deathMapKaribarai)
+                    Dim tokuteiKazeiShiireGaku As Decimal = GetTokuteiKazeiShiireGaku(False, zeiritsuKbn, ShohizeiUchiwakeInfoDs, kazeiWariai, cmmKomonsakiInfoData, listIsReducedTax)
                     Dim rows As CZaiShohizeiUchiwakeInfoData.C_ZaiShohizeiUchiwakeInfoRow() = SelectShohizeiUchiwakeRow(ShohizeiUchiwakeInfoDs, CStr(0), zeiritsuKbn)
                     If rows.Length <> 0 Then
                         ' When DateTo is on or before the date literal, ZeikomiTorihikiKingaku is
@@ -884,7 +884,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
                 Next
             ElseIf zaiBasicInfoData.M_ZaiBasicInfo(0).DirectDebitKbn.Equals("1") OrElse zaiBasicInfoData.M_ZaiBasicInfo(0).DirectDebitKbn.Equals("2") Then
                 For Each zeiritsuKbn As String In shohizeiJyushinggouSansyutsu
-                    Dim tokuteiKazeiShiireGaku As Decimal = GetTokuteiKazeiShiireGaku(False, zeiritsuKbn, ShohizeiUchiwakeInfoDs, kazeiWariai, cmmKomonsakiInfoData, deathMapKaribarai)
+                    Dim tokuteiKazeiShiireGaku As Decimal = GetTokuteiKazeiShiireGaku(False, zeiritsuKbn, ShohizeiUchiwakeInfoDs, kazeiWariai, cmmKomonsakiInfoData, listIsReducedTax)
                     Dim rows As CZaiShohizeiUchiwakeInfoData.C_ZaiShohizeiUchiwakeInfoRow() = SelectShohizeiUchiwakeRow(ShohizeiUchiwakeInfoDs, CStr(0), zeiritsuKbn)
                     If rows.Length <> 0 Then
                         If #9/30/2023# >= zaiDivideJudgementDataRow.DateTo Then
@@ -1245,9 +1245,9 @@ Partial Public Class ZaiShShohizeiCalcLogic
             kamotsuRow.GyoKbn = 0
             kamotsuRow.ShiireKamotsuKbn = 0
             kamotsuRow.ZeiritsuKbn = zeiritsuKbn
-            kamotsuRow.Zeiritsu = deathMapPercent(zeiritsuKbn)
-            kamotsuRow.NationalTexRate = deathMapKani(zeiritsuKbn)
-            kamotsuRow.IsReducedTax = deathMapKaribarai(zeiritsuKbn)
+            kamotsuRow.Zeiritsu = listZeiritsu(zeiritsuKbn)
+            kamotsuRow.NationalTexRate = listNationalTexRate(zeiritsuKbn)
+            kamotsuRow.IsReducedTax = listIsReducedTax(zeiritsuKbn)
             If result50.ContainsKey(zeiritsuKbn) Then
                 kamotsuRow.ZeikomiTorihikiKingakuKazei = result50(zeiritsuKbn).Zeinuki
                 kamotsuRow.ShohizeigakutoKazei = result50(zeiritsuKbn).Zeigaku
@@ -1317,9 +1317,9 @@ Partial Public Class ZaiShShohizeiCalcLogic
             kamotsuRow.GyoKbn = 0
             kamotsuRow.ShiireKamotsuKbn = 1
             kamotsuRow.ZeiritsuKbn = zeiritsuKbn
-            kamotsuRow.Zeiritsu = deathMapPercent(zeiritsuKbn)
-            kamotsuRow.NationalTexRate = deathMapKani(zeiritsuKbn)
-            kamotsuRow.IsReducedTax = deathMapKaribarai(zeiritsuKbn)
+            kamotsuRow.Zeiritsu = listZeiritsu(zeiritsuKbn)
+            kamotsuRow.NationalTexRate = listNationalTexRate(zeiritsuKbn)
+            kamotsuRow.IsReducedTax = listIsReducedTax(zeiritsuKbn)
             If result53.ContainsKey(zeiritsuKbn) Then
                 kamotsuRow.ZeinukiTorihikiKingakuKazei = result53(zeiritsuKbn).Zeinuki
                 kamotsuRow.ShohizeigakutoKazei = result53(zeiritsuKbn).Zeigaku
@@ -1347,9 +1347,9 @@ Partial Public Class ZaiShShohizeiCalcLogic
             kamotsuRow.GyoKbn = 0
             kamotsuRow.ShiireKamotsuKbn = 2
             kamotsuRow.ZeiritsuKbn = zeiritsuKbn
-            kamotsuRow.Zeiritsu = deathMapPercent(zeiritsuKbn)
-            kamotsuRow.NationalTexRate = deathMapKani(zeiritsuKbn)
-            kamotsuRow.IsReducedTax = deathMapKaribarai(zeiritsuKbn)
+            kamotsuRow.Zeiritsu = listZeiritsu(zeiritsuKbn)
+            kamotsuRow.NationalTexRate = listNationalTexRate(zeiritsuKbn)
+            kamotsuRow.IsReducedTax = listIsReducedTax(zeiritsuKbn)
             If result56.ContainsKey(zeiritsuKbn) Then
                 kamotsuRow.ZeikomiTorihikiKingakuKazei = result56(zeiritsuKbn).Zeinuki
                 kamotsuRow.ShohizeigakutoKazei = result56(zeiritsuKbn).Zeigaku
@@ -1377,9 +1377,9 @@ Partial Public Class ZaiShShohizeiCalcLogic
             kamotsuRow.GyoKbn = 0
             kamotsuRow.ShiireKamotsuKbn = 3
             kamotsuRow.ZeiritsuKbn = zeiritsuKbn
-            kamotsuRow.Zeiritsu = deathMapPercent(zeiritsuKbn)
-            kamotsuRow.NationalTexRate = deathMapKani(zeiritsuKbn)
-            kamotsuRow.IsReducedTax = deathMapKaribarai(zeiritsuKbn)
+            kamotsuRow.Zeiritsu = listZeiritsu(zeiritsuKbn)
+            kamotsuRow.NationalTexRate = listNationalTexRate(zeiritsuKbn)
+            kamotsuRow.IsReducedTax = listIsReducedTax(zeiritsuKbn)
             If result59.ContainsKey(zeiritsuKbn) Then
                 kamotsuRow.ZeikomiTorihikiKingakuKazei = result59(zeiritsuKbn).Zeinuki
                 kamotsuRow.ShohizeigakutoKazei = result59(zeiritsuKbn).Zeigaku
@@ -1406,15 +1406,15 @@ Partial Public Class ZaiShShohizeiCalcLogic
             ' ShiireKamotsuKbn 9 totals. ShiharaiTaikaTento pairs with IDs 62, 63 and 64, and
             ' ShiharaiTaikaChukai with 65, 66 and 67.
             Dim uchiwakeID As Integer = If(shiireKbn = ZaiShConst.ShiireKamotsuKbn.ShiharaiTaikaTento, 62, 65)
-            SetShiharaitaikaAndShohizei(shiireKbn, uchiwakeID, "ShiharaiTaikagakuKazei", "ShohizeigakutoKazei", shohizeiJyushinggouSansyutsu, deathMapPercent, deathMapKani, deathMapKaribarai, kazeiShiireInfo, ShohizeiUchiwakeInfoDs)
+            SetShiharaitaikaAndShohizei(shiireKbn, uchiwakeID, "ShiharaiTaikagakuKazei", "ShohizeigakutoKazei", shohizeiJyushinggouSansyutsu, listZeiritsu, listNationalTexRate, listIsReducedTax, kazeiShiireInfo, ShohizeiUchiwakeInfoDs)
         Next
         For Each shiireKbn As Integer In New ZaiShConst.ShiireKamotsuKbn() {ZaiShConst.ShiireKamotsuKbn.ShiharaiTaikaTento, ZaiShConst.ShiireKamotsuKbn.ShiharaiTaikaChukai}
             Dim uchiwakeID As Integer = If(shiireKbn = ZaiShConst.ShiireKamotsuKbn.ShiharaiTaikaTento, 63, 66)
-            SetShiharaitaikaAndShohizei(shiireKbn, uchiwakeID, "ShiharaiTaikagakuHiKazei", "ShohizeigakutoHiKazei", shohizeiJyushinggouSansyutsu, deathMapPercent, deathMapKani, deathMapKaribarai, kazeiShiireInfo, ShohizeiUchiwakeInfoDs)
+            SetShiharaitaikaAndShohizei(shiireKbn, uchiwakeID, "ShiharaiTaikagakuHiKazei", "ShohizeigakutoHiKazei", shohizeiJyushinggouSansyutsu, listZeiritsu, listNationalTexRate, listIsReducedTax, kazeiShiireInfo, ShohizeiUchiwakeInfoDs)
         Next
         For Each shiireKbn As Integer In New ZaiShConst.ShiireKamotsuKbn() {ZaiShConst.ShiireKamotsuKbn.ShiharaiTaikaTento, ZaiShConst.ShiireKamotsuKbn.ShiharaiTaikaChukai}
             Dim uchiwakeID As Integer = If(shiireKbn = ZaiShConst.ShiireKamotsuKbn.ShiharaiTaikaTento, 64, 67)
-            SetShiharaitaikaAndShohizei(shiireKbn, uchiwakeID, "ShiharaiTaikagaku", "Shohizeigakuto", shohizeiJyushinggouSansyutsu, deathMapPercent, deathMapKani, deathMapKaribarai, kazeiShiireInfo, ShohizeiUchiwakeInfoDs)
+            SetShiharaitaikaAndShohizei(shiireKbn, uchiwakeID, "ShiharaiTaikagaku", "Shohizeigakuto", shohizeiJyushinggouSansyutsu, listZeiritsu, listNationalTexRate, listIsReducedTax, kazeiShiireInfo, ShohizeiUchiwakeInfoDs)
         Next
 
         '仕入貨物区分=11 経過措置
@@ -1426,9 +1426,9 @@ Partial Public Class ZaiShShohizeiCalcLogic
             kamotsuRow.GyoKbn = 0
             kamotsuRow.ShiireKamotsuKbn = 11
             kamotsuRow.ZeiritsuKbn = zeiritsuKbn
-            kamotsuRow.Zeiritsu = deathMapPercent(zeiritsuKbn)
-            kamotsuRow.NationalTexRate = deathMapKani(zeiritsuKbn)
-            kamotsuRow.IsReducedTax = deathMapKaribarai(zeiritsuKbn)
+            kamotsuRow.Zeiritsu = listZeiritsu(zeiritsuKbn)
+            kamotsuRow.NationalTexRate = listNationalTexRate(zeiritsuKbn)
+            kamotsuRow.IsReducedTax = listIsReducedTax(zeiritsuKbn)
             If result86.ContainsKey(zeiritsuKbn) Then
                 kamotsuRow.ZeikomiTorihikiKingakuKazei = result86(zeiritsuKbn).Zeinuki
                 kamotsuRow.ShohizeigakutoKazei = result86(zeiritsuKbn).Zeigaku
@@ -1456,9 +1456,9 @@ Partial Public Class ZaiShShohizeiCalcLogic
             kamotsuRow.GyoKbn = 0
             kamotsuRow.ShiireKamotsuKbn = 12
             kamotsuRow.ZeiritsuKbn = zeiritsuKbn
-            kamotsuRow.Zeiritsu = deathMapPercent(zeiritsuKbn)
-            kamotsuRow.NationalTexRate = deathMapKani(zeiritsuKbn)
-            kamotsuRow.IsReducedTax = deathMapKaribarai(zeiritsuKbn)
+            kamotsuRow.Zeiritsu = listZeiritsu(zeiritsuKbn)
+            kamotsuRow.NationalTexRate = listNationalTexRate(zeiritsuKbn)
+            kamotsuRow.IsReducedTax = listIsReducedTax(zeiritsuKbn)
             If result89.ContainsKey(zeiritsuKbn) Then
                 kamotsuRow.ZeikomiTorihikiKingakuKazei = result89(zeiritsuKbn).Zeinuki
                 kamotsuRow.ShohizeigakutoKazei = result89(zeiritsuKbn).Zeigaku
@@ -1486,9 +1486,9 @@ Partial Public Class ZaiShShohizeiCalcLogic
             kamotsuRow.GyoKbn = 0
             kamotsuRow.ShiireKamotsuKbn = 15
             kamotsuRow.ZeiritsuKbn = zeiritsuKbn
-            kamotsuRow.Zeiritsu = deathMapPercent(zeiritsuKbn)
-            kamotsuRow.NationalTexRate = deathMapKani(zeiritsuKbn)
-            kamotsuRow.IsReducedTax = deathMapKaribarai(zeiritsuKbn)
+            kamotsuRow.Zeiritsu = listZeiritsu(zeiritsuKbn)
+            kamotsuRow.NationalTexRate = listNationalTexRate(zeiritsuKbn)
+            kamotsuRow.IsReducedTax = listIsReducedTax(zeiritsuKbn)
             If result98.ContainsKey(zeiritsuKbn) Then
                 kamotsuRow.ZeikomiTorihikiKingakuKazei = result98(zeiritsuKbn).Zeinuki
                 kamotsuRow.ShohizeigakutoKazei = result98(zeiritsuKbn).Zeigaku
@@ -1516,9 +1516,9 @@ Partial Public Class ZaiShShohizeiCalcLogic
             kamotsuRow.GyoKbn = 0
             kamotsuRow.ShiireKamotsuKbn = 16
             kamotsuRow.ZeiritsuKbn = zeiritsuKbn
-            kamotsuRow.Zeiritsu = deathMapPercent(zeiritsuKbn)
-            kamotsuRow.NationalTexRate = deathMapKani(zeiritsuKbn)
-            kamotsuRow.IsReducedTax = deathMapKaribarai(zeiritsuKbn)
+            kamotsuRow.Zeiritsu = listZeiritsu(zeiritsuKbn)
+            kamotsuRow.NationalTexRate = listNationalTexRate(zeiritsuKbn)
+            kamotsuRow.IsReducedTax = listIsReducedTax(zeiritsuKbn)
             If result101.ContainsKey(zeiritsuKbn) Then
                 kamotsuRow.ZeikomiTorihikiKingakuKazei = result101(zeiritsuKbn).Zeinuki
                 kamotsuRow.ShohizeigakutoKazei = result101(zeiritsuKbn).Zeigaku
@@ -1546,9 +1546,9 @@ Partial Public Class ZaiShShohizeiCalcLogic
             kamotsuRow.GyoKbn = 0
             kamotsuRow.ShiireKamotsuKbn = KessanTsuki
             kamotsuRow.ZeiritsuKbn = zeiritsuKbn
-            kamotsuRow.Zeiritsu = deathMapPercent(zeiritsuKbn)
-            kamotsuRow.NationalTexRate = deathMapKani(zeiritsuKbn)
-            kamotsuRow.IsReducedTax = deathMapKaribarai(zeiritsuKbn)
+            kamotsuRow.Zeiritsu = listZeiritsu(zeiritsuKbn)
+            kamotsuRow.NationalTexRate = listNationalTexRate(zeiritsuKbn)
+            kamotsuRow.IsReducedTax = listIsReducedTax(zeiritsuKbn)
             If result92.ContainsKey(zeiritsuKbn) Then
                 kamotsuRow.ZeikomiTorihikiKingakuKazei = result92(zeiritsuKbn).Zeinuki
                 kamotsuRow.ShohizeigakutoKazei = result92(zeiritsuKbn).Zeigaku
@@ -1576,9 +1576,9 @@ Partial Public Class ZaiShShohizeiCalcLogic
             kamotsuRow.GyoKbn = 0
             kamotsuRow.ShiireKamotsuKbn = 14
             kamotsuRow.ZeiritsuKbn = zeiritsuKbn
-            kamotsuRow.Zeiritsu = deathMapPercent(zeiritsuKbn)
-            kamotsuRow.NationalTexRate = deathMapKani(zeiritsuKbn)
-            kamotsuRow.IsReducedTax = deathMapKaribarai(zeiritsuKbn)
+            kamotsuRow.Zeiritsu = listZeiritsu(zeiritsuKbn)
+            kamotsuRow.NationalTexRate = listNationalTexRate(zeiritsuKbn)
+            kamotsuRow.IsReducedTax = listIsReducedTax(zeiritsuKbn)
             If result95.ContainsKey(zeiritsuKbn) Then
                 kamotsuRow.ZeikomiTorihikiKingakuKazei = result95(zeiritsuKbn).Zeinuki
                 kamotsuRow.ShohizeigakutoKazei = result95(zeiritsuKbn).Zeigaku
@@ -1606,9 +1606,9 @@ Partial Public Class ZaiShShohizeiCalcLogic
             kamotsuRow.GyoKbn = 0
             kamotsuRow.ShiireKamotsuKbn = 17
             kamotsuRow.ZeiritsuKbn = zeiritsuKbn
-            kamotsuRow.Zeiritsu = deathMapPercent(zeiritsuKbn)
-            kamotsuRow.NationalTexRate = deathMapKani(zeiritsuKbn)
-            kamotsuRow.IsReducedTax = deathMapKaribarai(zeiritsuKbn)
+            kamotsuRow.Zeiritsu = listZeiritsu(zeiritsuKbn)
+            kamotsuRow.NationalTexRate = listNationalTexRate(zeiritsuKbn)
+            kamotsuRow.IsReducedTax = listIsReducedTax(zeiritsuKbn)
             If result104.ContainsKey(zeiritsuKbn) Then
                 kamotsuRow.ZeikomiTorihikiKingakuKazei = result104(zeiritsuKbn).Zeinuki
                 kamotsuRow.ShohizeigakutoKazei = result104(zeiritsuKbn).Zeigaku
@@ -1636,9 +1636,9 @@ Partial Public Class ZaiShShohizeiCalcLogic
             kamotsuRow.GyoKbn = 0
             kamotsuRow.ShiireKamotsuKbn = 18
             kamotsuRow.ZeiritsuKbn = zeiritsuKbn
-            kamotsuRow.Zeiritsu = deathMapPercent(zeiritsuKbn)
-            kamotsuRow.NationalTexRate = deathMapKani(zeiritsuKbn)
-            kamotsuRow.IsReducedTax = deathMapKaribarai(zeiritsuKbn)
+            kamotsuRow.Zeiritsu = listZeiritsu(zeiritsuKbn)
+            kamotsuRow.NationalTexRate = listNationalTexRate(zeiritsuKbn)
+            kamotsuRow.IsReducedTax = listIsReducedTax(zeiritsuKbn)
             If result107.ContainsKey(zeiritsuKbn) Then
                 kamotsuRow.ZeikomiTorihikiKingakuKazei = result107(zeiritsuKbn).Zeinuki
                 kamotsuRow.ShohizeigakutoKazei = result107(zeiritsuKbn).Zeigaku
@@ -1663,9 +1663,9 @@ Partial Public Class ZaiShShohizeiCalcLogic
             kamotsuRow.GyoKbn = 0
             kamotsuRow.ShiireKamotsuKbn = 9
             kamotsuRow.ZeiritsuKbn = zeiritsuKbn
-            kamotsuRow.Zeiritsu = deathMapPercent(zeiritsuKbn)
-            kamotsuRow.NationalTexRate = deathMapKani(zeiritsuKbn)
-            kamotsuRow.IsReducedTax = deathMapKaribarai(zeiritsuKbn)
+            kamotsuRow.Zeiritsu = listZeiritsu(zeiritsuKbn)
+            kamotsuRow.NationalTexRate = listNationalTexRate(zeiritsuKbn)
+            kamotsuRow.IsReducedTax = listIsReducedTax(zeiritsuKbn)
             kamotsuRow.KojoShohizeigakuKazei = SumShohizeiPercentKazei(zeiritsuKbn)
             kamotsuRow.KojoShohizeigakuHiKazei = SumShohizeiPercentHiKazei(zeiritsuKbn)
             kamotsuRow.KojoShohizeigaku = SumShohizeiKani(zeiritsuKbn)
@@ -1674,7 +1674,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
 #End Region
 
         'フッター行の設定
-        Dim hiKazeiUriageTotal As Decimal = deathTotalPercent + RoundDown(deathTotalKani * 0.05D, 0)
+        Dim hiKazeiUriageTotal As Decimal = hiKazeiUriageGokei + RoundDown(yukashokenJyotoGokei * 0.05D, 0)
         ' Footers are set for IDs 0, 2 and 6 to 15; IDs 1, 3, 4 and 5 get none.
         For footerID As Integer = 0 To 15
             Select Case footerID
