@@ -201,7 +201,7 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
             Return
         End If
 
-        Dim hoge As Integer
+        Dim listHeight As Integer
 
         pTopLeft = dgdShiwakeDenpyo.PointToScreen(New Point(0, 0))
 
@@ -218,12 +218,12 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
 
         DropDownListFrom.Height = DropDownListbox.ItemHeight * (DropDownListbox.Items.Count + 1)
         DropDownListFrom.Height = DropDownListbox.Height
-        hoge = DropDownListbox.Height
+        listHeight = DropDownListbox.Height
 
         ' If the list would pass the bottom of the working area, it opens above the cell
         ' instead. For example, a cell top at 700 and a list height of 120 give y = 580.
-        If yY + hoge > rect.Bottom Then
-            yY = pTopLeft.Y + p.Top - hoge
+        If yY + listHeight > rect.Bottom Then
+            yY = pTopLeft.Y + p.Top - listHeight
         End If
 
         DropDownListFrom.Visible = True

@@ -237,21 +237,21 @@ Partial Public Class ZaiShShohizeiCalcLogic
         ZaiZeiritsuDac = Nothing
 
         '税率区分
-        Dim incomeTaxShory As String = GetZeiritsuKbn(userContext, zaiZeiritsuData, 5, False)
+        Dim zeiritsuKbn5 As String = GetZeiritsuKbn(userContext, zaiZeiritsuData, 5, False)
 
         If ZaiBasicInfoData.M_ZaiBasicInfo(0).ShohizeiCalcMethodKbn.Equals("0") _
                  OrElse ZaiBasicInfoData.M_ZaiBasicInfo(0).ShohizeiCalcMethodKbn.Equals("1") Then
             '総額表示
             '消費税額等（税込出力金額より)
-            ShinkokushoRow("KaniKingaku1") = Math.RoundDown(Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", KazeiUriageKazeiKbn, incomeTaxShory) * 100 / 105, 0) _
-                                                  + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeinukiKingaku", KazeiUriageKazeiKbn, incomeTaxShory), -3)
+            ShinkokushoRow("KaniKingaku1") = Math.RoundDown(Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", KazeiUriageKazeiKbn, zeiritsuKbn5) * 100 / 105, 0) _
+                                                  + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeinukiKingaku", KazeiUriageKazeiKbn, zeiritsuKbn5), -3)
             '内消費税額等（合計額）
-            ShinkokushoRow("KaniKingaku2") = Math.RoundDown(Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", KazeiUriageKazeiKbn, incomeTaxShory) * 100 / 105, -3) * 0.04D, 0) _
-                                            + Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeigakuKingaku", KazeiUriageKazeiKbn, incomeTaxShory) * 0.8D, 0)
+            ShinkokushoRow("KaniKingaku2") = Math.RoundDown(Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", KazeiUriageKazeiKbn, zeiritsuKbn5) * 100 / 105, -3) * 0.04D, 0) _
+                                            + Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeigakuKingaku", KazeiUriageKazeiKbn, zeiritsuKbn5) * 0.8D, 0)
             ShinkokushoRow("KaniKingaku2Kbn") = True
             '課税売上額（税込）
-            kazeiUriagedaka = Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", KazeiUriageKazeiKbn, incomeTaxShory) * 100 / 105, 0) _
-                                      + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeinukiKingaku", KazeiUriageKazeiKbn, incomeTaxShory)
+            kazeiUriagedaka = Math.RoundDown(TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", KazeiUriageKazeiKbn, zeiritsuKbn5) * 100 / 105, 0) _
+                                      + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeinukiKingaku", KazeiUriageKazeiKbn, zeiritsuKbn5)
             '特例を適用する 有
             ShinkokushoRow("TokureiYuko") = True
             '特例を適用しない
@@ -261,9 +261,9 @@ Partial Public Class ZaiShShohizeiCalcLogic
                 OrElse ZaiBasicInfoData.M_ZaiBasicInfo(0).ShohizeiCalcMethodKbn.Equals("3") Then
             '税抜表示
             '消費税額等（税込出力金額より)
-            ShinkokushoRow("KaniKingaku1") = Math.RoundDown((TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", KazeiUriageKazeiKbn, incomeTaxShory) _
-                                                        + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeinukiKingaku", KazeiUriageKazeiKbn, incomeTaxShory) _
-                                                        + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeigakuKingaku", KazeiUriageKazeiKbn, incomeTaxShory)) * 100 / 105, -3)
+            ShinkokushoRow("KaniKingaku1") = Math.RoundDown((TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", KazeiUriageKazeiKbn, zeiritsuKbn5) _
+                                                        + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeinukiKingaku", KazeiUriageKazeiKbn, zeiritsuKbn5) _
+                                                        + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeigakuKingaku", KazeiUriageKazeiKbn, zeiritsuKbn5)) * 100 / 105, -3)
             '内消費税額等（合計額）
             ShinkokushoRow("KaniKingaku2") = Math.RoundDown(NullReplace.NDec(ShinkokushoRow("KaniKingaku1")) * 0.04D, 0)
             ' In this path KaniKingaku2 is 4% of KaniKingaku1, which is already cut to
@@ -271,9 +271,9 @@ Partial Public Class ZaiShShohizeiCalcLogic
             ' 40,000.
             ShinkokushoRow("KaniKingaku2Kbn") = False
             '課税売上額（税込）
-            kazeiUriagedaka = Math.RoundDown((TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", KazeiUriageKazeiKbn, incomeTaxShory) _
-                                            + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeinukiKingaku", KazeiUriageKazeiKbn, incomeTaxShory) _
-                                            + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeigakuKingaku", KazeiUriageKazeiKbn, incomeTaxShory)) * 100 / 105, 0)
+            kazeiUriagedaka = Math.RoundDown((TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", KazeiUriageKazeiKbn, zeiritsuKbn5) _
+                                            + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeinukiKingaku", KazeiUriageKazeiKbn, zeiritsuKbn5) _
+                                            + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeigakuKingaku", KazeiUriageKazeiKbn, zeiritsuKbn5)) * 100 / 105, 0)
             '特例を適用する
             ShinkokushoRow("TokureiYuko") = False
             '特例を適用しない 無
@@ -283,11 +283,11 @@ Partial Public Class ZaiShShohizeiCalcLogic
         ' brought back to tax-exclusive by *100/105, then adds SonotaKingakku code 30 and
         ' subtracts code 31. The column name is spelled "SonotaKingakku" and must stay that
         ' way to match.
-        ShinkokushoRow("KaniKingaku15") = kazeiUriagedaka - Math.RoundDown((TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", TaikaHenkanKazeiKbn, incomeTaxShory) _
-                                                       + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeinukiKingaku", TaikaHenkanKazeiKbn, incomeTaxShory) _
-                                                       + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeigakuKingaku", TaikaHenkanKazeiKbn, incomeTaxShory)) * 100 / 105, 0) _
-                                                       + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "SonotaKingakku", "30", incomeTaxShory) _
-                                                       - TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "SonotaKingakku", "31", incomeTaxShory)
+        ShinkokushoRow("KaniKingaku15") = kazeiUriagedaka - Math.RoundDown((TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", TaikaHenkanKazeiKbn, zeiritsuKbn5) _
+                                                       + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeinukiKingaku", TaikaHenkanKazeiKbn, zeiritsuKbn5) _
+                                                       + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeigakuKingaku", TaikaHenkanKazeiKbn, zeiritsuKbn5)) * 100 / 105, 0) _
+                                                       + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "SonotaKingakku", "30", zeiritsuKbn5) _
+                                                       - TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "SonotaKingakku", "31", zeiritsuKbn5)
         ' The flags are fixed whichever calculation path was taken.
         ShinkokushoRow("KaniKingaku15Kbn") = True
 
@@ -297,12 +297,12 @@ Partial Public Class ZaiShShohizeiCalcLogic
         ShinkokushoRow("KaniKingaku5Kbn") = False
 
         '売上税額
-        ShinkokushoRow("KaniKingaku6") = Math.RoundDown((TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", "70", incomeTaxShory) _
-                                              + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeinukiKingaku", "70", incomeTaxShory) _
-                                              + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeigakuKingaku", "70", incomeTaxShory)) * 4 / 105, 0)
+        ShinkokushoRow("KaniKingaku6") = Math.RoundDown((TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeikomiKingaku", "70", zeiritsuKbn5) _
+                                              + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeinukiKingaku", "70", zeiritsuKbn5) _
+                                              + TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "ZeigakuKingaku", "70", zeiritsuKbn5)) * 4 / 105, 0)
 
         '特例計算
-        ShinkokushoRow("KaniKingaku10") = TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "SonotaKingakku", "81", incomeTaxShory)
+        ShinkokushoRow("KaniKingaku10") = TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "SonotaKingakku", "81", zeiritsuKbn5)
 
         '控除過大調整税額
         If mZaiZenkiZenzenkiShohizeigakuData.M_ZaiZenkiZenzenkiShohizeigaku.Count > 0 Then
@@ -312,7 +312,7 @@ Partial Public Class ZaiShShohizeiCalcLogic
         End If
 
         '返還等対価に係る税額
-        ShinkokushoRow("KaniKingaku21") = TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "SonotaKingakku", "82", incomeTaxShory)
+        ShinkokushoRow("KaniKingaku21") = TotalShohizeiDenpyoCalc(totalShohizeiDenpyoKekkaInfoData, "SonotaKingakku", "82", zeiritsuKbn5)
 
         'デフォルト
         ShinkokushoRow("KazeiUriage1RateKbn") = True
@@ -386,26 +386,26 @@ Partial Public Class ZaiShShohizeiCalcLogic
         '消費税申告書（簡易課税）に渡す
         instanceName = String.Format("Shz.DataAccess{0}.dll", context.SubSystemVersion)
         Dim shzCalcLogic As Object = Framework.Library.InstanceUtil.CreateInstance(instanceName, "ShzCalcLogic")
-        Dim hoge As New DataSet
-        hoge.Merge(shzDs.Tables("T_ShzFhyo5Kani"))
-        hoge.Merge(shzDs.Tables("T_ShzKazeiUriage"))
-        hoge.Merge(cmmKomonsakiInfoData.M_CmmKomonsakiInfo)
+        Dim shzCalcData As New DataSet
+        shzCalcData.Merge(shzDs.Tables("T_ShzFhyo5Kani"))
+        shzCalcData.Merge(shzDs.Tables("T_ShzKazeiUriage"))
+        shzCalcData.Merge(cmmKomonsakiInfoData.M_CmmKomonsakiInfo)
 
-        hoge = DirectCast(InstanceUtil.ExcuteInstanceMethod(shzCalcLogic, "Fuhyo5", context, hoge), DataSet)
-        ret.Fhyo5KanniDs.Merge(hoge.Tables("T_ShzFhyo5Kani"))
-        hoge = Nothing
+        shzCalcData = DirectCast(InstanceUtil.ExcuteInstanceMethod(shzCalcLogic, "Fuhyo5", context, shzCalcData), DataSet)
+        ret.Fhyo5KanniDs.Merge(shzCalcData.Tables("T_ShzFhyo5Kani"))
+        shzCalcData = Nothing
 
         '消費税申告書（総額にする金額）
         '消費税申告書（総額にする金額）に渡す
-        hoge = New DataSet
-        hoge.Merge(shzDs.Tables("T_ShzShinkokushoKani"))
-        hoge.Merge(shzDs.Tables("T_ShzKazeiUriage"))
+        shzCalcData = New DataSet
+        shzCalcData.Merge(shzDs.Tables("T_ShzShinkokushoKani"))
+        shzCalcData.Merge(shzDs.Tables("T_ShzKazeiUriage"))
         ' This takes the schedule as finished by Fuhyo5 from ret, not the row filled in this
         ' method.
-        hoge.Merge(ret.Fhyo5KanniDs.Tables("T_ShzFhyo5Kani"))
-        hoge.Merge(cmmKomonsakiInfoData.M_CmmKomonsakiInfo)
-        hoge = DirectCast(InstanceUtil.ExcuteInstanceMethod(shzCalcLogic, "ShinkokushoKani", context, hoge), DataSet)
-        ret.ShinkokushoKanniDs.Merge(hoge.Tables("T_ShzShinkokushoKani"))
+        shzCalcData.Merge(ret.Fhyo5KanniDs.Tables("T_ShzFhyo5Kani"))
+        shzCalcData.Merge(cmmKomonsakiInfoData.M_CmmKomonsakiInfo)
+        shzCalcData = DirectCast(InstanceUtil.ExcuteInstanceMethod(shzCalcLogic, "ShinkokushoKani", context, shzCalcData), DataSet)
+        ret.ShinkokushoKanniDs.Merge(shzCalcData.Tables("T_ShzShinkokushoKani"))
 
         shzCalcLogic = Nothing
         Return ret
