@@ -42,8 +42,8 @@ Partial Public Class ZaiShShohizeiCalcLogic
         Dim komonsakiNaibuID As Integer = userContext.Komonsaki.NaibuID
         Dim cmmKomonsakiData As CmmKomonsakiInfoData = komonsakiJigyoBunryoKbnInfoDac.SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0)
 
-        Dim ziginsuInfoDac As New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiBasicInfoDac
-        Dim basicInfoData As ZaiBasicInfoData = ziginsuInfoDac.SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0)
+        Dim basicInfoDac As New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiBasicInfoDac
+        Dim basicInfoData As ZaiBasicInfoData = basicInfoDac.SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0)
 
         Dim shohizeiCalcMethodKbn As String
 
@@ -151,8 +151,8 @@ Partial Public Class ZaiShShohizeiCalcLogic
         Dim komonsakiNaibuID As Integer = userContext.Komonsaki.NaibuID
         Dim cmmKomonsakiData As CmmKomonsakiInfoData = komonsakiJigyoBunryoKbnInfoDac.SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0)
 
-        Dim ziginsuInfoDac As New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiBasicInfoDac
-        Dim basicInfoData As ZaiBasicInfoData = ziginsuInfoDac.SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0)
+        Dim basicInfoDac As New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiBasicInfoDac
+        Dim basicInfoData As ZaiBasicInfoData = basicInfoDac.SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0)
 
         Dim shohizeiCalcMethodKbn As String
 
@@ -248,8 +248,8 @@ Partial Public Class ZaiShShohizeiCalcLogic
         Dim jimushoID As String = userContext.JimushoID
         Dim komonsakiNaibuID As Integer = userContext.Komonsaki.NaibuID
         Dim cmmKomonsakiData As CmmKomonsakiInfoData = komonsakiJigyoBunryoKbnInfoDac.SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0)
-        Dim ziginsuInfoDac As New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiBasicInfoDac
-        Dim basicInfoData As ZaiBasicInfoData = ziginsuInfoDac.SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0)
+        Dim basicInfoDac As New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiBasicInfoDac
+        Dim basicInfoData As ZaiBasicInfoData = basicInfoDac.SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0)
 
         '消費税額計算方式区分を取得
         Dim shohizeiCalcMethodKbn As String
@@ -360,8 +360,8 @@ Partial Public Class ZaiShShohizeiCalcLogic
         Dim jimushoID As String = userContext.JimushoID
         Dim komonsakiNaibuID As Integer = userContext.Komonsaki.NaibuID
         Dim cmmKomonsakiData As CmmKomonsakiInfoData = komonsakiJigyoBunryoKbnInfoDac.SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0)
-        Dim ziginsuInfoDac As New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiBasicInfoDac
-        Dim basicInfoData As ZaiBasicInfoData = ziginsuInfoDac.SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0)
+        Dim basicInfoDac As New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiBasicInfoDac
+        Dim basicInfoData As ZaiBasicInfoData = basicInfoDac.SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0)
 
         '消費税額計算方式区分を取得
         Dim shohizeiCalcMethodKbn As String
@@ -462,8 +462,8 @@ Partial Public Class ZaiShShohizeiCalcLogic
         Dim jimushoID As String = userContext.JimushoID
         Dim komonsakiNaibuID As Integer = userContext.Komonsaki.NaibuID
         Dim cmmKomonsakiData As CmmKomonsakiInfoData = komonsakiJigyoBunryoKbnInfoDac.SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0)
-        Dim ziginsuInfoDac As New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiBasicInfoDac
-        Dim basicInfoData As ZaiBasicInfoData = ziginsuInfoDac.SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0)
+        Dim basicInfoDac As New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiBasicInfoDac
+        Dim basicInfoData As ZaiBasicInfoData = basicInfoDac.SelectInfo(jimushoID, komonsakiNaibuID, Nothing, Nothing, 0)
 
         'DACを新規作成しShinkokushoKbnキーでデータを取得する
         Dim zenzenkiDac As New Jalnorex.Ixvorio.Zai.Fw.DataAccess.ZaiZenkiZenzenkiShohizeigakuDac
