@@ -165,21 +165,21 @@ Public Class ZaiShYosokuhyoOutputCreateLogic
             totalCount += kazeiKikanTable(i)
         Next
 
-        For Each fkajo As String In (From k In zeiritsuDs.M_ZaiZeiritsu Where Not (k.ZeiritsuKbn = "0" OrElse k.ZeiritsuKbn = "9" OrElse k.IsReducedTax) Select k.ZeiritsuKbn Distinct)
-            If allZeiritsuRates.ContainsKey(fkajo) Then
-                Dim refZeiritsuRate As ZeiritsuRateInfo = allZeiritsuRates(fkajo)
+        For Each targetZeiritsuKbn As String In (From k In zeiritsuDs.M_ZaiZeiritsu Where Not (k.ZeiritsuKbn = "0" OrElse k.ZeiritsuKbn = "9" OrElse k.IsReducedTax) Select k.ZeiritsuKbn Distinct)
+            If allZeiritsuRates.ContainsKey(targetZeiritsuKbn) Then
+                Dim refZeiritsuRate As ZeiritsuRateInfo = allZeiritsuRates(targetZeiritsuKbn)
 
                 ' 同一日に税率の変更が起きている場合はその時点の割合を求める
-                Dim kazeiWariai As Double = If(totalCount = 0, 0, kazeiKikanTable(CInt(fkajo)) / CType(totalCount, Double) * 100)
+                Dim kazeiWariai As Double = If(totalCount = 0, 0, kazeiKikanTable(CInt(targetZeiritsuKbn)) / CType(totalCount, Double) * 100)
                 ' Month share over a fixed 12 months, for example 9 months gives 75.
-                Dim juzonWariai As Double = CDbl(CDec(juzonShisanTable(CInt(fkajo))) / 12 * 100)
-                Dim kazeiShisanWariai As Double = CDbl(CDec(kazeiShisanTable(CInt(fkajo))) / 12 * 100)
+                Dim juzonWariai As Double = CDbl(CDec(juzonShisanTable(CInt(targetZeiritsuKbn))) / 12 * 100)
+                Dim kazeiShisanWariai As Double = CDbl(CDec(kazeiShisanTable(CInt(targetZeiritsuKbn))) / 12 * 100)
 
                 ' The standard rate's month percentage is split over every rate that started on
                 ' the same date by its share. Example: 50 with shares 0.8 and 0.2 gives 40 and 10.
-                tokiWariai(CInt(fkajo)) = kazeiWariai * refZeiritsuRate.Wariai
-                yokukiWariai(CInt(fkajo)) = juzonWariai * refZeiritsuRate.Wariai
-                yokuyokukiWariai(CInt(fkajo)) = kazeiShisanWariai * refZeiritsuRate.Wariai
+                tokiWariai(CInt(targetZeiritsuKbn)) = kazeiWariai * refZeiritsuRate.Wariai
+                yokukiWariai(CInt(targetZeiritsuKbn)) = juzonWariai * refZeiritsuRate.Wariai
+                yokuyokukiWariai(CInt(targetZeiritsuKbn)) = kazeiShisanWariai * refZeiritsuRate.Wariai
 
                 For Each rate As ZeiritsuRateInfo In allZeiritsuRates.Values.Where(Function(x) x.FromDate = refZeiritsuRate.FromDate AndAlso x.ZeiritsuKbn <> refZeiritsuRate.ZeiritsuKbn)
                     tokiWariai(CInt(rate.ZeiritsuKbn)) = kazeiWariai * rate.Wariai
@@ -187,9 +187,9 @@ Public Class ZaiShYosokuhyoOutputCreateLogic
                     yokuyokukiWariai(CInt(rate.ZeiritsuKbn)) = kazeiShisanWariai * rate.Wariai
                 Next
             Else
-                tokiWariai(CInt(fkajo)) = If(totalCount = 0, 0, kazeiKikanTable(CInt(fkajo)) / CType(totalCount, Double) * 100)
-                yokukiWariai(CInt(fkajo)) = CDbl(CDec(juzonShisanTable(CInt(fkajo))) / 12 * 100)
-                yokuyokukiWariai(CInt(fkajo)) = CDbl(CDec(kazeiShisanTable(CInt(fkajo))) / 12 * 100)
+                tokiWariai(CInt(targetZeiritsuKbn)) = If(totalCount = 0, 0, kazeiKikanTable(CInt(targetZeiritsuKbn)) / CType(totalCount, Double) * 100)
+                yokukiWariai(CInt(targetZeiritsuKbn)) = CDbl(CDec(juzonShisanTable(CInt(targetZeiritsuKbn))) / 12 * 100)
+                yokuyokukiWariai(CInt(targetZeiritsuKbn)) = CDbl(CDec(kazeiShisanTable(CInt(targetZeiritsuKbn))) / 12 * 100)
             End If
         Next
 
