@@ -278,13 +278,13 @@ Public Class ZaiShZeigakuAfter201910OutputCreateLogic
         Dim Shohizei10perFuhyo11Row As DataTable = Nothing        '附表1-1
         Dim Shohizei10perFuhyo41Row As DataTable = Nothing        '附表4-1
         Dim ShohizeiShinkokushoIppanTable As DataTable = Nothing  '申告書（一般用）
-        Dim ShohizeiShunsu5DanKaniRow As DataTable = Nothing      '申告書（簡易課税用）
+        Dim ShohizeiShinkokushoKaniTable As DataTable = Nothing      '申告書（簡易課税用）
         Dim shzBaseRow As DataTable = Nothing
 
         ' Each flag records whether its source has a first row. Every Rows(0) read below is
         ' guarded by its flag.
         Dim isShzIppanRowExists As Boolean = False
-        Dim isShz10perFuhyo11Nisi As Boolean = False
+        Dim isShz10perFuhyo11 As Boolean = False
         Dim isShz10perFuhyo21 As Boolean = False
         Dim isShz10perFuhyo22 As Boolean = False
         Dim isShz10perFuhyo41 As Boolean = False
@@ -303,10 +303,10 @@ Public Class ZaiShZeigakuAfter201910OutputCreateLogic
             End If
             isShzKaniRowExists = HasRecordCheck(shShohizeiCalcInfoDs.Shz10PerShinkokushoKaniDs)
             If isShzKaniRowExists = True Then
-                ShohizeiShunsu5DanKaniRow = shShohizeiCalcInfoDs.Shz10PerShinkokushoKaniDs.Tables(0)
+                ShohizeiShinkokushoKaniTable = shShohizeiCalcInfoDs.Shz10PerShinkokushoKaniDs.Tables(0)
             End If
-            isShz10perFuhyo11Nisi = HasRecordCheck(shShohizeiCalcInfoDs.Shz10PerFuhyo11Ds)
-            If isShz10perFuhyo11Nisi = True Then
+            isShz10perFuhyo11 = HasRecordCheck(shShohizeiCalcInfoDs.Shz10PerFuhyo11Ds)
+            If isShz10perFuhyo11 = True Then
                 Shohizei10perFuhyo11Row = shShohizeiCalcInfoDs.Shz10PerFuhyo11Ds.Tables(0)
             End If
             isShz10perFuhyo21 = HasRecordCheck(shShohizeiCalcInfoDs.Shz10PerFuhyo21Ds)
@@ -327,11 +327,11 @@ Public Class ZaiShZeigakuAfter201910OutputCreateLogic
 
             isShzKaniRowExists = HasRecordCheck(shShohizeiCalcInfoDs.ShzVR051ShinkokushoKaniDs)
             If isShzKaniRowExists = True Then
-                ShohizeiShunsu5DanKaniRow = shShohizeiCalcInfoDs.ShzVR051ShinkokushoKaniDs.Tables(0)
+                ShohizeiShinkokushoKaniTable = shShohizeiCalcInfoDs.ShzVR051ShinkokushoKaniDs.Tables(0)
             End If
 
-            isShz10perFuhyo11Nisi = HasRecordCheck(shShohizeiCalcInfoDs.Shz10PerFuhyo11Ds)
-            If isShz10perFuhyo11Nisi = True Then
+            isShz10perFuhyo11 = HasRecordCheck(shShohizeiCalcInfoDs.Shz10PerFuhyo11Ds)
+            If isShz10perFuhyo11 = True Then
                 Shohizei10perFuhyo11Row = shShohizeiCalcInfoDs.Shz10PerFuhyo11Ds.Tables(0)
             End If
 
@@ -386,7 +386,7 @@ Public Class ZaiShZeigakuAfter201910OutputCreateLogic
             ' A simplified client with no simplified-return row gets a blank line, even when a
             ' general-return row exists.
             If isShzKaniRowExists = True Then
-                row.Jisseki1 = NullReplace.NDec(ShohizeiShunsu5DanKaniRow.Rows(0)("KaniKingaku1"))
+                row.Jisseki1 = NullReplace.NDec(ShohizeiShinkokushoKaniTable.Rows(0)("KaniKingaku1"))
             Else
                 row.SetJisseki1Null()
             End If
@@ -399,7 +399,7 @@ Public Class ZaiShZeigakuAfter201910OutputCreateLogic
         ' 消費税額　②
         If row.KazeiKbn = ZaiShConst.KazeiKbnKaniKazei Then '簡易課税用
             If isShzKaniRowExists = True Then
-                row.Jisseki2 = NullReplace.NDec(ShohizeiShunsu5DanKaniRow.Rows(0)("KaniKingaku2"))
+                row.Jisseki2 = NullReplace.NDec(ShohizeiShinkokushoKaniTable.Rows(0)("KaniKingaku2"))
             Else
                 row.SetJisseki2Null()
             End If
@@ -567,7 +567,7 @@ Public Class ZaiShZeigakuAfter201910OutputCreateLogic
 
         If row.KazeiKbn = ZaiShConst.KazeiKbnKaniKazei Then
             If isShzKaniRowExists = True Then
-                row.Jisseki9 = NullReplace.NDec(ShohizeiShunsu5DanKaniRow.Rows(0)("KaniKingaku4"))
+                row.Jisseki9 = NullReplace.NDec(ShohizeiShinkokushoKaniTable.Rows(0)("KaniKingaku4"))
             Else
                 row.SetJisseki9Null()
             End If
@@ -580,7 +580,7 @@ Public Class ZaiShZeigakuAfter201910OutputCreateLogic
         ' （５）
         If row.KazeiKbn = ZaiShConst.KazeiKbnKaniKazei Then
             If isShzKaniRowExists = True Then
-                row.Jisseki10 = NullReplace.NDec(ShohizeiShunsu5DanKaniRow.Rows(0)("KaniKingaku5"))
+                row.Jisseki10 = NullReplace.NDec(ShohizeiShinkokushoKaniTable.Rows(0)("KaniKingaku5"))
             Else
                 row.SetJisseki10Null()
             End If
@@ -592,7 +592,7 @@ Public Class ZaiShZeigakuAfter201910OutputCreateLogic
         ' （６）
         If row.KazeiKbn = ZaiShConst.KazeiKbnKaniKazei Then
             If isShzKaniRowExists = True Then
-                row.Jisseki11 = NullReplace.NDec(ShohizeiShunsu5DanKaniRow.Rows(0)("KaniKingaku6"))
+                row.Jisseki11 = NullReplace.NDec(ShohizeiShinkokushoKaniTable.Rows(0)("KaniKingaku6"))
             Else
                 row.SetJisseki11Null()
             End If
@@ -610,8 +610,8 @@ Public Class ZaiShZeigakuAfter201910OutputCreateLogic
             row.SetJisseki12Null()
         End If
         If isShzKaniRowExists = True Then
-            row.Jisseki13 = NullReplace.NDec(ShohizeiShunsu5DanKaniRow.Rows(0)("KaniKingaku9")) - _
-                            NullReplace.NDec(ShohizeiShunsu5DanKaniRow.Rows(0)("KaniKingaku8"))
+            row.Jisseki13 = NullReplace.NDec(ShohizeiShinkokushoKaniTable.Rows(0)("KaniKingaku9")) - _
+                            NullReplace.NDec(ShohizeiShinkokushoKaniTable.Rows(0)("KaniKingaku8"))
         Else
             row.SetJisseki13Null()
         End If
@@ -622,8 +622,8 @@ Public Class ZaiShZeigakuAfter201910OutputCreateLogic
             row.SetJisseki14Null()
         End If
         If isShzKaniRowExists = True Then
-            row.Jisseki15 = NullReplace.NDec(ShohizeiShunsu5DanKaniRow.Rows(0)("KaniKingaku20")) - _
-                            NullReplace.NDec(ShohizeiShunsu5DanKaniRow.Rows(0)("KaniKingaku19"))
+            row.Jisseki15 = NullReplace.NDec(ShohizeiShinkokushoKaniTable.Rows(0)("KaniKingaku20")) - _
+                            NullReplace.NDec(ShohizeiShinkokushoKaniTable.Rows(0)("KaniKingaku19"))
         Else
             row.SetJisseki15Null()
         End If
@@ -764,7 +764,7 @@ Public Class ZaiShZeigakuAfter201910OutputCreateLogic
                     Else
                         row.Item(String.Format("Kingaku{0}{1}", jigyoBunruiPostfix, jigyoKaishuNo)) = DBNull.Value
                     End If
-                ElseIf isShz10perFuhyo11Nisi = True Then
+                ElseIf isShz10perFuhyo11 = True Then
                     row.Item(String.Format("Kingaku{0}{1}", jigyoBunruiPostfix, jigyoKaishuNo)) = NullReplace.NDec(Shohizei10perFuhyo11Row.Rows(0).Item(String.Format("Fhyo1_1Kingaku{1}{0}", jigyoBunruiPostfix, jigyoKaishuNo)))
                 Else
                     row.Item(String.Format("Kingaku{0}{1}", jigyoBunruiPostfix, jigyoKaishuNo)) = DBNull.Value
@@ -779,14 +779,14 @@ Public Class ZaiShZeigakuAfter201910OutputCreateLogic
                             row.Item(String.Format("Kingaku{0}{1}_1", jigyoBunruiPostfix, jigyoKaishuNo)) = kingaku1Value
                         End If
                     Else
-                        If isShz10perFuhyo11Nisi = True Then
+                        If isShz10perFuhyo11 = True Then
                             kingaku1Value = NullReplace.NDec(Shohizei10perFuhyo11Row.Rows(0).Item(String.Format("Fhyo1_1Kingaku{1}_1{0}", jigyoBunruiPostfix, jigyoKaishuNo)))
                             row.Item(String.Format("Kingaku{0}{1}_1", jigyoBunruiPostfix, jigyoKaishuNo)) = kingaku1Value
                         End If
 
                         ' 売上用金額を新規作成
                         If jigyoBunruiPostfix <> "D" Then
-                            If isShz10perFuhyo11Nisi = True Then
+                            If isShz10perFuhyo11 = True Then
                                 kingaku2Value = NullReplace.NDec(Shohizei10perFuhyo11Row.Rows(0).Item(String.Format("Fhyo1_1Kingaku{1}_2{0}", jigyoBunruiPostfix, jigyoKaishuNo)))
                                 row.Item(String.Format("Kingaku{0}{1}_2", jigyoBunruiPostfix, jigyoKaishuNo)) = kingaku2Value
                             End If
@@ -798,13 +798,13 @@ Public Class ZaiShZeigakuAfter201910OutputCreateLogic
                 If jigyoKaishuNo = 5 AndAlso row.KazeiKbn <> ZaiShConst.KazeiKbnKaniKazei Then
                     Dim kingaku1Value As Object = DBNull.Value
                     Dim kingaku2Value As Object = DBNull.Value
-                    If isShz10perFuhyo11Nisi = True Then
+                    If isShz10perFuhyo11 = True Then
                         kingaku1Value = NullReplace.NDec(Shohizei10perFuhyo11Row.Rows(0).Item(String.Format("Fhyo1_1Kingaku{1}_1{0}", jigyoBunruiPostfix, jigyoKaishuNo)))
                         row.Item(String.Format("Kingaku{0}{1}_1", jigyoBunruiPostfix, jigyoKaishuNo)) = kingaku1Value
                     End If
                     ' 売上用金額を新規作成
                     If jigyoBunruiPostfix <> "D" Then
-                        If isShz10perFuhyo11Nisi = True Then
+                        If isShz10perFuhyo11 = True Then
                             kingaku2Value = NullReplace.NDec(Shohizei10perFuhyo11Row.Rows(0).Item(String.Format("Fhyo1_1Kingaku{1}_2{0}", jigyoBunruiPostfix, jigyoKaishuNo)))
                             row.Item(String.Format("Kingaku{0}{1}_2", jigyoBunruiPostfix, jigyoKaishuNo)) = kingaku2Value
                         End If
@@ -847,7 +847,7 @@ Public Class ZaiShZeigakuAfter201910OutputCreateLogic
             Else
                 row.SetKingakuF10Null()
             End If
-        ElseIf isShz10perFuhyo11Nisi = True Then
+        ElseIf isShz10perFuhyo11 = True Then
             row.KingakuF10 = NullReplace.NDec(Shohizei10perFuhyo11Row.Rows(0).Item("Fhyo1_1Kingaku10F"))
         Else
             row.SetKingakuF10Null()
@@ -1114,7 +1114,7 @@ Public Class ZaiShZeigakuAfter201910OutputCreateLogic
             row.JokenKanniShohizei = kanniTmpJokenShohizei
 
             If isShzKaniRowExists = True Then
-                row.JokenKanniShiireZeigaku = NullReplace.NDec(ShohizeiShunsu5DanKaniRow.Rows(0)("KaniKingaku4"))
+                row.JokenKanniShiireZeigaku = NullReplace.NDec(ShohizeiShinkokushoKaniTable.Rows(0)("KaniKingaku4"))
             Else
                 row.SetJokenKanniShiireZeigakuNull()
             End If
@@ -1227,17 +1227,17 @@ Public Class ZaiShZeigakuAfter201910OutputCreateLogic
         Dim jigyoBunruiHashtable As New Hashtable
         If jigyoBunruiCalcKekkaInfo2Ds IsNot Nothing AndAlso _
            jigyoBunruiCalcKekkaInfo2Ds.C_ZaiJigyoBunruiCalcKekkaInfo2.Count <> 0 Then
-            For Each ZeiritsuKbnFuyou As Integer In {1, 2, 3, 4, 5, 0, 9}
+            For Each zeiritsuKbn As Integer In {1, 2, 3, 4, 5, 0, 9}
 
                 Dim jigyoBunruiInfoRow() As CZaiJigyoBunruiCalcKekkaInfo2Data.C_ZaiJigyoBunruiCalcKekkaInfo2Row = _
-                                                CType(jigyoBunruiCalcKekkaInfo2Ds.C_ZaiJigyoBunruiCalcKekkaInfo2.Select(String.Format("ZeiritsuKbn = '{0}'", ZeiritsuKbnFuyou)), CZaiJigyoBunruiCalcKekkaInfo2Data.C_ZaiJigyoBunruiCalcKekkaInfo2Row())
+                                                CType(jigyoBunruiCalcKekkaInfo2Ds.C_ZaiJigyoBunruiCalcKekkaInfo2.Select(String.Format("ZeiritsuKbn = '{0}'", zeiritsuKbn)), CZaiJigyoBunruiCalcKekkaInfo2Data.C_ZaiJigyoBunruiCalcKekkaInfo2Row())
                 ' A rate class is kept only when it has exactly one result row. Zero rows, or
                 ' several, leave its key out. Keys: 1 to 5 map to A to E, 0 to GokeiP and 9 to
                 ' SyokeiP3.
                 If jigyoBunruiInfoRow.Length = 1 Then
                     Dim jigyoBunrui As String = String.Empty
                     'サブシステム20191001修正
-                    Select Case ZeiritsuKbnFuyou
+                    Select Case zeiritsuKbn
                         Case 0
                             jigyoBunrui = GokeiP
                         Case 1
@@ -1838,13 +1838,13 @@ Public Class ZaiShZeigakuAfter201910OutputCreateLogic
         Dim jigyoBunruiHashtable As New Hashtable
         If jigyoBunruiCalcKekkaInfo2Ds IsNot Nothing AndAlso _
            jigyoBunruiCalcKekkaInfo2Ds.C_ZaiJigyoBunruiCalcKekkaInfo2.Count <> 0 Then
-            For Each ZeiritsuKbnFuyou As Integer In {1, 2, 3, 4, 5, 9, 0}
+            For Each zeiritsuKbn As Integer In {1, 2, 3, 4, 5, 9, 0}
 
                 Dim jigyoBunruiInfoRow() As CZaiJigyoBunruiCalcKekkaInfo2Data.C_ZaiJigyoBunruiCalcKekkaInfo2Row = _
-                                                CType(jigyoBunruiCalcKekkaInfo2Ds.C_ZaiJigyoBunruiCalcKekkaInfo2.Select(String.Format("ZeiritsuKbn = '{0}'", ZeiritsuKbnFuyou)), CZaiJigyoBunruiCalcKekkaInfo2Data.C_ZaiJigyoBunruiCalcKekkaInfo2Row())
+                                                CType(jigyoBunruiCalcKekkaInfo2Ds.C_ZaiJigyoBunruiCalcKekkaInfo2.Select(String.Format("ZeiritsuKbn = '{0}'", zeiritsuKbn)), CZaiJigyoBunruiCalcKekkaInfo2Data.C_ZaiJigyoBunruiCalcKekkaInfo2Row())
                 If jigyoBunruiInfoRow.Length = 1 Then
                     Dim jigyoBunrui As String = String.Empty
-                    Select Case ZeiritsuKbnFuyou
+                    Select Case zeiritsuKbn
                         Case 0
                             jigyoBunrui = GokeiP
                         Case 9
