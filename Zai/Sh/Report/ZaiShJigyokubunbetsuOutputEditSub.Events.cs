@@ -79,7 +79,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
 		/// </summary>
 		private void Detail_Format(object sender, EventArgs e)
 		{
-			decimal uriagekeistp;
+			decimal uriagewariaivalue;
 			// 現在の詳細行ソース
 			DataRow dr = reportDataSource.Rows[m_currentDetailSourceRowIndex];
 
@@ -255,12 +255,12 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
 			{
 				//売上割合 
 				uriagewariai = (TextBox)Detail.Controls["UriageWariai" + i];
-				uriagekeistp = 0;
+				uriagewariaivalue = 0;
 				{
-					uriagekeistp = NullReplace.NDec(dr["UriageWariai" + i]);
+					uriagewariaivalue = NullReplace.NDec(dr["UriageWariai" + i]);
 					// A zero ratio uses "##.#", which prints nothing for zero; a nonzero ratio
 					// uses "#0.0", so 0.5 prints as 0.5 rather than .5.
-					if (0 == uriagekeistp)
+					if (0 == uriagewariaivalue)
 					{
 						uriagewariai.OutputFormat = GetOutputFormat("##.#");
 					}
@@ -273,7 +273,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
 				if (0 == NullReplace.NDec(dr["UriageWariai" + i]))
 					uriagewariai.Value = NullReplace.NDec(dr["UriageWariai" + i]).ToString();
 				else
-					uriagewariai.Value = string.Format("{0:#0.0}", uriagekeistp) + "%";
+					uriagewariai.Value = string.Format("{0:#0.0}", uriagewariaivalue) + "%";
 
 				//割合線テキスト追加
 				uriagewariaitext = (TextBox)this.Detail.Controls["UriageWariaiText" + i];
