@@ -190,8 +190,8 @@ Public Class frmZaiShKeisanHohoBetsuOutput
     Private Sub frmZaiShKeisanHohoBetsuOutput_F9KeyDown() Handles MyBase.F9KeyDown
         '消費税情報内訳データセット
         Dim shohizeiTotalMeise As CZaiShohizeiErrorListOutputMeisaiData = Nothing
-        Dim sampleNo As CZaiJigyoBunruiCalcKekkaInfoData = Nothing
-        Dim sampleNo2 As CZaiJigyoBunruiCalcKekkaInfo2Data = Nothing
+        Dim jigyoBunruiCalcKekkaInfo As CZaiJigyoBunruiCalcKekkaInfoData = Nothing
+        Dim jigyoBunruiCalcKekkaInfo2 As CZaiJigyoBunruiCalcKekkaInfo2Data = Nothing
         Dim shohizeiTotalData As CZaiTotalShohizeiDenpyoKekkaInfoData = Nothing
         Dim args As PrintShijiDataInfo
         Dim PintBase As ZaiShKeisanHohoBetsuOutputResultData
@@ -351,32 +351,32 @@ Public Class frmZaiShKeisanHohoBetsuOutput
                 ' also need it, not only the VR051 branch.
                 divideJudgeData = createGW.DivideJudgement(UserContext, 1, fromTsuki, toTsuki)
 
-                ' Chowa1Gou and Chowa2Gou fill sampleNo; every other form fills sampleNo2. The
+                ' Chowa1Gou and Chowa2Gou fill jigyoBunruiCalcKekkaInfo; every other form fills jigyoBunruiCalcKekkaInfo2. The
                 ' unused one stays Nothing, and both go to ShohizeiCalc2.
                 If shinkokushoYoshiki = ZaiShConst.ShinkokushoYoshikiKbn.Chowa1Gou OrElse shinkokushoYoshiki = ZaiShConst.ShinkokushoYoshikiKbn.Chowa2Gou Then
                     'VR-028.①項に登録された消費税区分単位の課税売上計算有無項目が「0:課税売上計算しない」の消費税集計事業分類計算
-                    sampleNo = createGW.JigyoBunruiCalc1(UserContext, shohizeiTotalData)
-                    sampleNo = GetKekkaInfo(sampleNo)
+                    jigyoBunruiCalcKekkaInfo = createGW.JigyoBunruiCalc1(UserContext, shohizeiTotalData)
+                    jigyoBunruiCalcKekkaInfo = GetKekkaInfo(jigyoBunruiCalcKekkaInfo)
 
-                    If (sampleNo Is Nothing) Then
+                    If (jigyoBunruiCalcKekkaInfo Is Nothing) Then
                         Me.Close()
                         Exit Sub
                     End If
                 ElseIf shinkokushoYoshiki = ZaiShConst.ShinkokushoYoshikiKbn.Chowa3Gou OrElse shinkokushoYoshiki = ZaiShConst.ShinkokushoYoshikiKbn.Chowa3GouGenmen Then
                     'VR-028.①項に登録された消費税区分単位の課税売上計算有無項目が「0:課税売上計算しない」の消費税集計事業分類計算 For 第２号様式
-                    sampleNo2 = createGW.JigyoBunruiCalc2(UserContext, shohizeiTotalData)
-                    sampleNo2 = GetKekkaInfo2(sampleNo2)
+                    jigyoBunruiCalcKekkaInfo2 = createGW.JigyoBunruiCalc2(UserContext, shohizeiTotalData)
+                    jigyoBunruiCalcKekkaInfo2 = GetKekkaInfo2(jigyoBunruiCalcKekkaInfo2)
 
-                    If (sampleNo2 Is Nothing) Then
+                    If (jigyoBunruiCalcKekkaInfo2 Is Nothing) Then
                         Me.Close()
                         Exit Sub
                     End If
                 ElseIf shinkokushoYoshiki = ZaiShConst.ShinkokushoYoshikiKbn.Chowa4Gou Then
                     'VR-028.①項に登録された消費税区分単位の課税売上計算有無項目が「0:課税売上計算しない」の消費税集計事業分類計算 For 第４号様式
-                    sampleNo2 = createGW.JigyoBunruiCalc10Per(UserContext, shohizeiTotalData)
-                    sampleNo2 = GetKekkaInfo2(sampleNo2)
+                    jigyoBunruiCalcKekkaInfo2 = createGW.JigyoBunruiCalc10Per(UserContext, shohizeiTotalData)
+                    jigyoBunruiCalcKekkaInfo2 = GetKekkaInfo2(jigyoBunruiCalcKekkaInfo2)
 
-                    If (sampleNo2 Is Nothing) Then
+                    If (jigyoBunruiCalcKekkaInfo2 Is Nothing) Then
                         Me.Close()
                         Exit Sub
                     End If
@@ -399,18 +399,18 @@ Public Class frmZaiShKeisanHohoBetsuOutput
                     Dim obj As Object = InstanceUtil.CreateInstance(AssyNmaeS, "ShzZaimuLogic")
                     Dim ds As System.Data.DataSet = DirectCast(InstanceUtil.ExcuteInstanceMethod(obj, "GetShzTableIppan", subSysUserCtx), System.Data.DataSet)
                     'VR-028.①項に登録された消費税区分単位の課税売上計算有無項目が「0:課税売上計算しない」の消費税集計事業分類計算 For VR-051 & 第６号様式
-                    sampleNo2 = createGW.JigyoBunruiCalcVR051(UserContext, shohizeiTotalData, vr051ControlData)
+                    jigyoBunruiCalcKekkaInfo2 = createGW.JigyoBunruiCalcVR051(UserContext, shohizeiTotalData, vr051ControlData)
 
                     ' The selection dialog is shown only when T_ShzBase has a first row whose
                     ' NiwaritokureiKbn is not True. A missing dataset, table or row skips the
                     ' dialog and keeps the calculated data as is.
                     If Not (ds Is Nothing) AndAlso Not (ds.Tables("T_ShzBase") Is Nothing) AndAlso Not (ds.Tables("T_ShzBase").Rows.Count = 0) AndAlso Not (NullReplace.NBool(ds.Tables("T_ShzBase").Rows(0)("NiwaritokureiKbn")) = True) Then
-                        sampleNo2 = GetKekkaInfo2(sampleNo2)
+                        jigyoBunruiCalcKekkaInfo2 = GetKekkaInfo2(jigyoBunruiCalcKekkaInfo2)
                     End If
 
                     ' Here Nothing comes either from a cancelled dialog or from
                     ' JigyoBunruiCalcVR051 itself, and both close the screen.
-                    If (sampleNo2 Is Nothing) Then
+                    If (jigyoBunruiCalcKekkaInfo2 Is Nothing) Then
                         Me.Close()
                         Exit Sub
                     End If
@@ -420,7 +420,7 @@ Public Class frmZaiShKeisanHohoBetsuOutput
                 vr051CalcData = createGW.DivideVR051CalcControl(UserContext, divideJudgeData, errorDenpyoArray)
 
                 'VR-028.消費税課税事業者が行う法人税特別税__共同企業体の事業分類別計算
-                ShohizeiCalcKekkaInfoData = createGW.ShohizeiCalc2(UserContext, shohizeiTotalData, sampleNo, sampleNo2, divideJudgeData, vr051CalcData, fromTsuki, toTsuki, False, 1, True, True)
+                ShohizeiCalcKekkaInfoData = createGW.ShohizeiCalc2(UserContext, shohizeiTotalData, jigyoBunruiCalcKekkaInfo, jigyoBunruiCalcKekkaInfo2, divideJudgeData, vr051CalcData, fromTsuki, toTsuki, False, 1, True, True)
 
                 Dim fromMonth As Integer = uclFromOutputMonth.GetTsukisu()
                 Dim toMonth As Integer = uclToOutputMonth.GetTsukisu()
@@ -440,9 +440,9 @@ Public Class frmZaiShKeisanHohoBetsuOutput
                     shohizeiTotalData.Dispose()
                     shohizeiTotalData = Nothing
                 End If
-                If sampleNo IsNot Nothing Then
-                    sampleNo.Dispose()
-                    sampleNo = Nothing
+                If jigyoBunruiCalcKekkaInfo IsNot Nothing Then
+                    jigyoBunruiCalcKekkaInfo.Dispose()
+                    jigyoBunruiCalcKekkaInfo = Nothing
                 End If
                 ShohizeiCalcKekkaInfoData = Nothing
                 CloseProgress()
@@ -582,28 +582,28 @@ Public Class frmZaiShKeisanHohoBetsuOutput
         Dim errDenpyoArray As New ArrayList()
 
         'エラーリスト出力対象の消費税情報内訳行をすべて取得
-        Dim einzaiO8PerDenList() As CZaiShohizeiErrorListOutputMeisaiData.C_ZaiShohizeiErrorListOutputMeisaiRow = _
+        Dim errorMeisai() As CZaiShohizeiErrorListOutputMeisaiData.C_ZaiShohizeiErrorListOutputMeisaiRow = _
          DirectCast(cErrorListData.C_ZaiShohizeiErrorListOutputMeisai.Select("GyoKbn = 1"), CZaiShohizeiErrorListOutputMeisaiData.C_ZaiShohizeiErrorListOutputMeisaiRow())
 
         '対象データがある場合
-        If (0 < einzaiO8PerDenList.Length) Then
+        If (0 < errorMeisai.Length) Then
 
             ' The progress bar is hidden while the modal warning list is open and shown again only
             ' on OK.
             CloseProgress()
             '消費税データ発生警告リスト画面を表示する
-            Using sampleFrm As New frmZaiShShohizeiErrorList()
-                sampleFrm.ShohizeiErrorListOutputMeisai = cErrorListData
-                If (FormController.Instance.ShowDialog(sampleFrm, Me, Nothing) = Windows.Forms.DialogResult.OK) Then
+            Using frm As New frmZaiShShohizeiErrorList()
+                frm.ShohizeiErrorListOutputMeisai = cErrorListData
+                If (FormController.Instance.ShowDialog(frm, Me, Nothing) = Windows.Forms.DialogResult.OK) Then
 
                     ShowProgress()
                     '同じ伝票番号を排除して配列を作成
-                    For ind As Integer = 0 To einzaiO8PerDenList.Length - 1
+                    For ind As Integer = 0 To errorMeisai.Length - 1
                         ' Duplicates are dropped and first-seen order is kept, so serials 5, 5, 7
                         ' give {5, 7}. Contains is a linear scan, so cost grows with the square of
                         ' the row count.
-                        If (Not errDenpyoArray.Contains(einzaiO8PerDenList(ind).ShiwakeSerialNumber)) Then
-                            errDenpyoArray.Add(einzaiO8PerDenList(ind).ShiwakeSerialNumber)
+                        If (Not errDenpyoArray.Contains(errorMeisai(ind).ShiwakeSerialNumber)) Then
+                            errDenpyoArray.Add(errorMeisai(ind).ShiwakeSerialNumber)
                         End If
                     Next
 
@@ -629,13 +629,13 @@ Public Class frmZaiShKeisanHohoBetsuOutput
         ' The progress bar is closed before the dialog. On OK it reopens and the dialog's
         ' KazeiKikankeiInfo replaces the input. On cancel the method returns Nothing and the bar
         ' stays closed.
-        Using sampleFrm As New frmZaiSh8PerMinashiSelect()
-            sampleFrm.KazeiKikankeiInfo = jigyoBunruiCalcKekkaInfo
+        Using frm As New frmZaiSh8PerMinashiSelect()
+            frm.KazeiKikankeiInfo = jigyoBunruiCalcKekkaInfo
 
             CloseProgress()
-            If (FormController.Instance.ShowDialog(sampleFrm, Me, Nothing) = Windows.Forms.DialogResult.OK) Then
+            If (FormController.Instance.ShowDialog(frm, Me, Nothing) = Windows.Forms.DialogResult.OK) Then
                 ShowProgress()
-                jigyoBunruiCalcKekkaInfo = sampleFrm.KazeiKikankeiInfo
+                jigyoBunruiCalcKekkaInfo = frm.KazeiKikankeiInfo
             Else
                 Return Nothing
             End If
@@ -652,14 +652,14 @@ Public Class frmZaiShKeisanHohoBetsuOutput
     Private Function GetKekkaInfo2(ByVal jigyoBunruiCalcKekkaInfo2 As CZaiJigyoBunruiCalcKekkaInfo2Data) As CZaiJigyoBunruiCalcKekkaInfo2Data
         ' This follows the same flow as GetKekkaInfo for the six-category data, and Nothing again
         ' means the dialog was cancelled.
-        Using sampleFrm As New frmZaiSh6ShuMinashiSelect()
-            sampleFrm.KazeiKikankeiInfo = jigyoBunruiCalcKekkaInfo2
+        Using frm As New frmZaiSh6ShuMinashiSelect()
+            frm.KazeiKikankeiInfo = jigyoBunruiCalcKekkaInfo2
 
             CloseProgress()
 
-            If (FormController.Instance.ShowDialog(sampleFrm, Me, Nothing) = Windows.Forms.DialogResult.OK) Then
+            If (FormController.Instance.ShowDialog(frm, Me, Nothing) = Windows.Forms.DialogResult.OK) Then
                 ShowProgress()
-                jigyoBunruiCalcKekkaInfo2 = sampleFrm.KazeiKikankeiInfo
+                jigyoBunruiCalcKekkaInfo2 = frm.KazeiKikankeiInfo
             Else
                 Return Nothing
             End If
