@@ -347,11 +347,11 @@ Public Class frmZaiShKikanShitei
                 registrationDate = Me.CmmKomonsakiInvoiceInfoData.M_CmmKomonsakiInvoiceInfo(0).RegistrationDate
             End If
 
-            Dim ftuc As New Jalnorex.Ixvorio.Framework.UI.ServiceGateway.FwkKomonsakiUtilLogicGW
+            Dim komonsakiUtilLogicGW As New Jalnorex.Ixvorio.Framework.UI.ServiceGateway.FwkKomonsakiUtilLogicGW
             ' This works on a copy, so Me.UserContext stays unchanged until the input form is
             ' about to open.
-            Dim sysUserContext As UserContextData = ftuc.Copy2NewUserContext(Me.UserContext)
-            sysUserContext = ftuc.GetSubSystemUserContext(sysUserContext, sysUserContext.Komonsaki.NaibuID, "Shz")
+            Dim sysUserContext As UserContextData = komonsakiUtilLogicGW.Copy2NewUserContext(Me.UserContext)
+            sysUserContext = komonsakiUtilLogicGW.GetSubSystemUserContext(sysUserContext, sysUserContext.Komonsaki.NaibuID, "Shz")
             sysUserContext.OwnerSubSystemID = Me.UserContext.SubSystemID
             sysUserContext.OwnerSubSystemVersion = Me.UserContext.SubSystemVersion
             ' For example, SubSystemVersion 3 gives "Shz.BusinessLogic3.dll". The methods below
