@@ -262,10 +262,10 @@ Public Class frmZaiShShohyoHozonchoOutput
                 UIUtil.ShowMessage(Me.UserContext, "Zai_Err_OutputNoData", "", "", "", "", "", "")
                 Exit Sub
             End If
-            Dim livesList As PrintShijiDataInfo = New PrintShijiDataInfo()
+            Dim printInfo As PrintShijiDataInfo = New PrintShijiDataInfo()
 
-            livesList.Add("ZaiShShohyoHozonchoOutputEdit", Nothing, reportdata)
-            ReportStartCallingAuto(livesList)
+            printInfo.Add("ZaiShShohyoHozonchoOutputEdit", Nothing, reportdata)
+            ReportStartCallingAuto(printInfo)
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("F9:出力開始実行時に例外が発生しました。", ex)
@@ -440,7 +440,7 @@ Public Class frmZaiShShohyoHozonchoOutput
     ''' <returns>判定結果（True:入力有効 False:入力不正)</returns>
     ''' <remarks></remarks>
     Private Function IsValidInputData() As Boolean
-        Dim smkLib As New Zai.Fw.UI.ServiceGateway.ZaiFwTsukisuCalcLogicGW
+        Dim tsukisuCalcLogicGW As New Zai.Fw.UI.ServiceGateway.ZaiFwTsukisuCalcLogicGW
         Dim result As Boolean = False
 
         Dim kiKbn As Zai.Fw.Data.ZaiFwConst.KiKbn
@@ -460,7 +460,7 @@ Public Class frmZaiShShohyoHozonchoOutput
             Return False
         End If
         ' The to-month uses HasShiwakeTsukiInputCheck instead of this check.
-        result = smkLib.HasTsukiInputCheck(Me.UserContext, kiKbn, CInt(Me.uclFromOutputMonth.Value))
+        result = tsukisuCalcLogicGW.HasTsukiInputCheck(Me.UserContext, kiKbn, CInt(Me.uclFromOutputMonth.Value))
         If Not result Then
             CloseProgress()
             Me.uclFromOutputMonth.SetError()
@@ -481,7 +481,7 @@ Public Class frmZaiShShohyoHozonchoOutput
             Return False
         End If
 
-        result = smkLib.HasShiwakeTsukiInputCheck(Me.UserContext, kiKbn, CInt(Me.uclToOutputMonth.Value))
+        result = tsukisuCalcLogicGW.HasShiwakeTsukiInputCheck(Me.UserContext, kiKbn, CInt(Me.uclToOutputMonth.Value))
         If Not result Then
             CloseProgress()
             Me.uclToOutputMonth.SetError()
