@@ -510,7 +510,7 @@ Public Class frmZaiShZeigakuOutput
         uclFromOutputMonth.ClearError()
         uclToOutputMonth.ClearError()
 
-        Dim ged As New ZaiFwUI.ServiceGateway.ZaiFwTsukisuCalcLogicGW
+        Dim tsukisuCalcLogicGW As New ZaiFwUI.ServiceGateway.ZaiFwTsukisuCalcLogicGW
 
         If uclFromOutputMonth.Value Is Nothing Then
             ' The caller opened the progress display; it is closed before the message is shown.
