@@ -2105,10 +2105,10 @@ Public Class ZaiSpKaikeiDataChushutsuBusinessLogic
         Dim kamokuCodeFrom As Integer
         Dim kamokuCodeNull As Boolean
         Dim kamokuCodeFromNull As Boolean
-        Dim hojoCodeToNutteki As String
-        Dim hojoCodeFromNutteki As String
+        Dim hojoCodeTo As String
+        Dim hojoCodeFrom As String
         Dim kamokuCode As Integer
-        Dim hojoCodeNutteki As String
+        Dim hojoCode As String
         Dim hojoCodeNull As Boolean
         Dim hojoCodeToNull As Boolean
         Dim hojoCodeFromNull As Boolean
@@ -2122,8 +2122,8 @@ Public Class ZaiSpKaikeiDataChushutsuBusinessLogic
         ' 抽出設定のFrom-To項目を取得する
         kamokuCodeTo = targetRow.KamokuCodeTo
         kamokuCodeFrom = targetRow.KamokuCodeFrom
-        hojoCodeToNutteki = targetRow.HojoCodeTo
-        hojoCodeFromNutteki = targetRow.HojoCodeFrom
+        hojoCodeTo = targetRow.HojoCodeTo
+        hojoCodeFrom = targetRow.HojoCodeFrom
 
         ' 科目、補助科目とも抽出設定 From-To 項目に値がないならTrueを返す
         If kamokuCodeNull AndAlso _
@@ -2138,7 +2138,7 @@ Public Class ZaiSpKaikeiDataChushutsuBusinessLogic
         kamokuCode = hojoZandakaRow.KamokuCode
         ' Only the part of the sub-account code that MidB returns from position 1, length 3, takes
         ' part in the comparison.
-        hojoCodeNutteki = Framework.Library.Strings.MidB(hojoZandakaRow.HojoCode, 1, 3)
+        hojoCode = Framework.Library.Strings.MidB(hojoZandakaRow.HojoCode, 1, 3)
         '----------------データ無し（全部入る）考慮-------------------
         'ａ．科目抽出From-Toデータが入っていないので、データは必ず入る
         'ｂ．科目抽出From-Toデータは入っているが、補助科目抽出From-Toデータが入っていないので、データは必ず入る
@@ -2156,7 +2156,7 @@ Public Class ZaiSpKaikeiDataChushutsuBusinessLogic
                 ' the account code alone. The comparison is the culture-sensitive
                 ' String.CompareTo.
                 If hojoCodeFromNull = False AndAlso Not hojoCodeNull Then
-                    If hojoCodeNutteki.CompareTo(hojoCodeFromNutteki) < 0 Then
+                    If hojoCode.CompareTo(hojoCodeFrom) < 0 Then
                         Return False
                     End If
                 End If
@@ -2172,7 +2172,7 @@ Public Class ZaiSpKaikeiDataChushutsuBusinessLogic
                 ' The upper bound is inclusive. A sub-account code equal to HojoCodeTo stays in
                 ' range.
                 If hojoCodeToNull = False AndAlso Not hojoCodeNull Then
-                    If hojoCodeToNutteki.CompareTo(hojoCodeNutteki) < 0 Then
+                    If hojoCodeTo.CompareTo(hojoCode) < 0 Then
                         Return False
                     End If
                 End If
