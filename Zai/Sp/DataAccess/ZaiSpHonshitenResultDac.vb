@@ -22,19 +22,19 @@ Public Class ZaiSpHonshitenResultDac
     ''' </summary>
     Public Function SelectData(ByVal userContext As UserContextData) As ZaiSpHonshitenResultData
         Dim dataResult As New ZaiSpHonshitenResultData
-        Dim cCommonSdatasync As New CmmFw2KomonsakiInfoDac
-        Dim cCommonComoDatasync As New CmmFw2KomonsakiShoriKbnDac
+        Dim cCmmKomonsakiInfo As New CmmFw2KomonsakiInfoDac
+        Dim cCmmKomonsakiShoriKbn As New CmmFw2KomonsakiShoriKbnDac
         Dim cZaiBasic As New ZaiBasicInfoDac
         Dim cCmmZaiKomonsakiBumonInfo As New CmmFw2ZaiKomonsakiBumonInfoDac
         Dim comon As DataSet
 
         ' 顧問先DB以外の データセット 取得
-        comon = cCommonSdatasync.SelectInfoFw2HonshitenGappeiJoin(userContext.JimushoID, userContext.Komonsaki.NaibuID, userContext.SubSystemID, Nothing, Nothing, userContext.SubSystemVersion)
+        comon = cCmmKomonsakiInfo.SelectInfoFw2HonshitenGappeiJoin(userContext.JimushoID, userContext.Komonsaki.NaibuID, userContext.SubSystemID, Nothing, Nothing, userContext.SubSystemVersion)
         ' DirectCast throws InvalidCastException if the DAC returns a DataSet of another type.
         dataResult.CmmKomonsakiInfo = DirectCast(comon, CmmKomonsakiInfoData)
 
         ' 事務所 COMODB 処理区分.補正値区分 取得
-        comon = cCommonComoDatasync.SelectInfoFw2JimushoID(userContext.JimushoID, Nothing, Nothing, userContext.SubSystemVersion)
+        comon = cCmmKomonsakiShoriKbn.SelectInfoFw2JimushoID(userContext.JimushoID, Nothing, Nothing, userContext.SubSystemVersion)
         dataResult.CmmKomonsakiShoriKbn = DirectCast(comon, CmmKomonsakiShoriKbnData)
 
         comon = cZaiBasic.SelectInfo(userContext.JimushoID, userContext.Komonsaki.NaibuID, Nothing, Nothing, userContext.SubSystemVersion)
