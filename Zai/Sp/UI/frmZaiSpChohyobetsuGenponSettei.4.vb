@@ -501,7 +501,7 @@ Partial Public Class frmZaiSpChohyobetsuGenponSettei
                     ' anything else is read as a total row, where only the first mapping row
                     ' is used.
                     If ("0").Equals(ChohyoInyoKamokuData(0).InyoKamokuKbn) Then
-                        Dim NahukaKamoku As Integer = 0
+                        Dim deletedKamokuCount As Integer = 0
                         For i As Integer = 0 To ChohyoInyoKamokuData.Length - 1
                             sqlWherestr.Remove(0, sqlWherestr.Length)
                             sqlWherestr.AppendFormat("KamokuNaibuID = {0}", ChohyoInyoKamokuData(i).InyoKamokuNaibuID)
@@ -556,9 +556,9 @@ Partial Public Class frmZaiSpChohyobetsuGenponSettei
                                 ' mapping of the row is dropped, a placeholder of kind 0 is
                                 ' added so the row keeps a record.
                                 ChohyoInyoKamokuGenponData.M_ZaiChohyoInyoKamokuGenpon.RemoveM_ZaiChohyoInyoKamokuGenponRow(ChohyoInyoKamokuData(i))
-                                NahukaKamoku = NahukaKamoku + 1
+                                deletedKamokuCount = deletedKamokuCount + 1
 
-                                If NahukaKamoku.Equals(ChohyoInyoKamokuData.Length) Then
+                                If deletedKamokuCount.Equals(ChohyoInyoKamokuData.Length) Then
                                     AddNaibuRecord(ChohyoOrderData(selectIndex), selectIndex, 0)
                                 End If
                             End If
