@@ -316,14 +316,14 @@ Partial Public Class frmZaiSpChohyobetsuGenponSettei
                 sb.AppendFormat(" AND HyoKbn = {0}", Me.hyoKbn)
                 sb.AppendFormat(" AND Renban = {0}", selectChohyoKamokuCode(i).GyoRenban)
 
-                Dim renrakuHoUnsoRows() As ZaiChohyoOrderGenponData.M_ZaiChohyoOrderGenponRow
+                Dim chohyoOrderRows() As ZaiChohyoOrderGenponData.M_ZaiChohyoOrderGenponRow
 
-                renrakuHoUnsoRows = DirectCast(Me.ChohyoOrderGenponData.M_ZaiChohyoOrderGenpon.Select(sb.ToString), ZaiChohyoOrderGenponData.M_ZaiChohyoOrderGenponRow())
+                chohyoOrderRows = DirectCast(Me.ChohyoOrderGenponData.M_ZaiChohyoOrderGenpon.Select(sb.ToString), ZaiChohyoOrderGenponData.M_ZaiChohyoOrderGenponRow())
 
                 ' NameKakkoKbn "0" means no bracket. The bracket cells were already cleared above.
-                If renrakuHoUnsoRows.Length > 0 AndAlso renrakuHoUnsoRows(0).NameKakkoKbn <> "0" Then
+                If chohyoOrderRows.Length > 0 AndAlso chohyoOrderRows(0).NameKakkoKbn <> "0" Then
 
-                    Me.KakkoSettei(NullReplace.NInt(renrakuHoUnsoRows(0).NameKakkoKbn), row)
+                    Me.KakkoSettei(NullReplace.NInt(chohyoOrderRows(0).NameKakkoKbn), row)
 
                 End If
 
