@@ -247,9 +247,9 @@ Partial Public Class frmZaiSpCreateKamokuGenpon
 			' The trimmed name is compared with an exact, case-sensitive match. Exit For means at
 			' most one prompt appears.
 			If kamokuName.Equals(row.KamokuTaikeiName) Then
-				Dim per2 As DialogResult = UIUtil.ShowMessage(Me.UserContext, "Zai_Con_AlreadyKamokutaikei", "", "", "", "", "", "")
+				Dim messageResult As DialogResult = UIUtil.ShowMessage(Me.UserContext, "Zai_Con_AlreadyKamokutaikei", "", "", "", "", "", "")
 				' Any answer other than No keeps the duplicate name and continues.
-				If per2 <> Windows.Forms.DialogResult.No Then
+				If messageResult <> Windows.Forms.DialogResult.No Then
 					Exit For
 				Else
 					Me.txtKamokuName.Focus()
