@@ -68,14 +68,14 @@ Public Class frmZaiSpIjyoRestoreShori
     ''' <remarks></remarks>
     Private Sub frmZaiSpIjyoRestoreShori_Load(sender As Object, e As EventArgs) Handles Me.Load
 
-        Dim neko As ZaiSpIjyoRestoreShoriBusinessLogicGW
+        Dim gwIjyoRestoreShori As ZaiSpIjyoRestoreShoriBusinessLogicGW
 
         Try
-            neko = New ZaiSpIjyoRestoreShoriBusinessLogicGW()
+            gwIjyoRestoreShori = New ZaiSpIjyoRestoreShoriBusinessLogicGW()
             'BL呼び出し
             ''存在するユーザー毎に行を作る
             ''ユーザーに一致する行を表示する
-            m_IjyoRestoreShoriData = neko.GetData(UserContext)
+            m_IjyoRestoreShoriData = gwIjyoRestoreShori.GetData(UserContext)
             m_ShiwakeDenpyoTempCount = IjyoRestoreShoriData.CZaiShiwakeDenpyoTempCount
 
             ''コントローラー
@@ -118,7 +118,7 @@ Public Class frmZaiSpIjyoRestoreShori
             UIUtil.ShowErrorMessage("仕訳伝票異常終了復旧処理画面の初期処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Error, False)
 
         Finally
-            neko = Nothing
+            gwIjyoRestoreShori = Nothing
         End Try
 
 
@@ -130,16 +130,16 @@ Public Class frmZaiSpIjyoRestoreShori
     ''' <remarks></remarks>
     Private Sub frmZaiSpIjyoRestoreShori_F10KeyDown() Handles uclBaseFunction.F10KeyDown
         Try
-            Dim sal() As GrapeCity.Win.ElTabelle.MRange
+            Dim selectionRanges() As GrapeCity.Win.ElTabelle.MRange
             Dim irow As Integer
-            sal = Me.dgdIjyoRestore.GetSelectionRanges
-            Dim tumeiki As GrapeCity.Win.ElTabelle.MPosition
+            selectionRanges = Me.dgdIjyoRestore.GetSelectionRanges
+            Dim topLeftPos As GrapeCity.Win.ElTabelle.MPosition
             Dim current_row As Integer
-            For lp As Integer = 0 To sal.Length - 1
+            For lp As Integer = 0 To selectionRanges.Length - 1
 
                 ' Each selection range covers BottomRight.MRow - TopLeft.MRow + 1 rows. For
                 ' example, rows 2 to 4 give 3. The array below is sized from this total.
-                current_row = sal(lp).BottomRightPosition.MRow - sal(lp).TopLeftPosition.MRow + 1
+                current_row = selectionRanges(lp).BottomRightPosition.MRow - selectionRanges(lp).TopLeftPosition.MRow + 1
                 irow = irow + current_row
 
             Next
@@ -149,10 +149,10 @@ Public Class frmZaiSpIjyoRestoreShori
             Dim user_row_number(user_array_number) As Integer
             Dim hakikomi_kensu As Integer = 0
             Dim user_array As Integer = 0
-            For i As Integer = 0 To sal.Length - 1
+            For i As Integer = 0 To selectionRanges.Length - 1
 
-                tumeiki = sal(i).TopLeftPosition
-                For m As Integer = tumeiki.MRow To sal(i).BottomRightPosition.MRow
+                topLeftPos = selectionRanges(i).TopLeftPosition
+                For m As Integer = topLeftPos.MRow To selectionRanges(i).BottomRightPosition.MRow
                     user_row_number(user_array) = m
                     user_array = user_array + 1
                     ' Column 2 holds the pending voucher count written at Load. If every selected
@@ -256,10 +256,10 @@ Public Class frmZaiSpIjyoRestoreShori
                 End Try
 
                 'BL呼び出し
-                Dim neko As New ZaiSpIjyoRestoreShoriBusinessLogicGW()
+                Dim gwIjyoRestoreShori As New ZaiSpIjyoRestoreShoriBusinessLogicGW()
                 ' This count is taken after the commit attempt, using only the users that were
                 ' committed. A nonzero result triggers the renumbered-voucher message.
-                Dim sakusei As Integer = neko.GetSakuseiCount(UserContext, 0, commit_list.ToArray())
+                Dim sakusei As Integer = gwIjyoRestoreShori.GetSakuseiCount(UserContext, 0, commit_list.ToArray())
 
                 If s_list.Count <> 0 Then
                     UIUtil.ShowMessage(UserContext, "Zai_Err_OccupyTsukiRestore", "UserID", String.Join(vbCrLf, s_list.ToArray), "", "", "", "")
