@@ -127,7 +127,7 @@ Partial Public Class frmZaiSpIkkatsuChikan
         Dim tmpUpdateMasterList As List(Of Integer)
         Dim FromTsukisu As Integer
         Dim ToTsukisu As Integer
-        Dim tsukiDBless As Boolean
+        Dim tsukiLockFlg As Boolean
         Dim returnValue As Boolean
         ' The code pickers return -1 when nothing usable is entered; such fields are sent as
         ' DBNull.
@@ -138,7 +138,7 @@ Partial Public Class frmZaiSpIkkatsuChikan
             tmpUpdateMasterList = New List(Of Integer)(m_AfterTsukisu)
             FromTsukisu = 0
             ToTsukisu = 0
-            tsukiDBless = False
+            tsukiLockFlg = False
 
             Dim gw As ZaiSpIkkatsuChikanBusinessLogicGW = New ZaiSpIkkatsuChikanBusinessLogicGW()
 
@@ -232,13 +232,13 @@ Partial Public Class frmZaiSpIkkatsuChikan
                 If occupyCheckCount = 1 Then
                     ' 排他エラー
                     UIUtil.ShowMessage(UserContext, "Zai_Err_OccupyShiwakeTsuki")
-                    ' tsukiDBless is still False here, so the Finally block sends no release for
+                    ' tsukiLockFlg is still False here, so the Finally block sends no release for
                     ' this attempt.
                     Return False
                 End If
                 ' Set only after the months were taken, so Finally releases them only in that
                 ' case.
-                tsukiDBless = True
+                tsukiLockFlg = True
             End If
 
             Dim serialList As New List(Of Integer)
@@ -323,7 +323,7 @@ Partial Public Class frmZaiSpIkkatsuChikan
         Finally
             ' The release list is rebuilt from the From..To range only. Months that came from
             ' m_AfterTsukisu are not included.
-            If tsukiDBless Then
+            If tsukiLockFlg Then
                 Dim logicGW As New ZaiFwCommonLogicGW()
                 ' システムロック情報を削除する
                 tmpUpdateMasterList.Clear()
