@@ -502,13 +502,13 @@ Public Class frmZaiSpKaikeiDataChushutsu
 
         '初期表示フォルダの取得
         Dim defaultFolderpath As String
-        Dim shinseishoFolder As String
+        Dim exportFolder As String
         Dim gw As New FwkFolderSettingLogicGW
-        shinseishoFolder = gw.GetFolderPath(UserContext, KomonsakiFolder)
+        exportFolder = gw.GetFolderPath(UserContext, KomonsakiFolder)
         gw = Nothing
 
         ' カレントの事業所ID配下のフォルダを初期表示とする
-        defaultFolderpath = Path.Combine(shinseishoFolder, UserContext.Komonsaki.KomonsakiID)
+        defaultFolderpath = Path.Combine(exportFolder, UserContext.Komonsaki.KomonsakiID)
 
         ' The progress window covers the directory checks and the folder creation, and it is
         ' closed on both paths.
