@@ -26,12 +26,12 @@ Imports Jalnorex.Ixvorio.Zai.Sp.UI.ServiceGateway
         Try
             ' A holder of any other type makes this cast throw, and the Catch below then reports
             ' the error and closes the screen.
-            Dim phdHolder As ZaiSpKaikeiDataOutputHolder = CType(DataHolder, ZaiSpKaikeiDataOutputHolder)
+            Dim kaikeiDataOutputHolder As ZaiSpKaikeiDataOutputHolder = CType(DataHolder, ZaiSpKaikeiDataOutputHolder)
 
             ' The data object is rebuilt on every load from the two values in the holder.
             KaikeiDataOutputData = New ZaiSpKaikeiDataOutputData()
-            KaikeiDataOutputData.KaikeiDataExportShijiOutput = phdHolder.KaikeiDataExportShiji
-            KaikeiDataOutputData.KaikeiDataExportShijiShosaiOutput = phdHolder.KaikeiDataExportShijiShosai
+            KaikeiDataOutputData.KaikeiDataExportShijiOutput = kaikeiDataOutputHolder.KaikeiDataExportShiji
+            KaikeiDataOutputData.KaikeiDataExportShijiShosaiOutput = kaikeiDataOutputHolder.KaikeiDataExportShijiShosai
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("会計データ抽出指示一覧表出力画面：Load処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
@@ -46,8 +46,8 @@ Imports Jalnorex.Ixvorio.Zai.Sp.UI.ServiceGateway
     ''' <summary>F9キーDownイベント</summary>
     Private Sub frmZaiSpKaikeiDataOutput_F9KeyDown() Handles uclFunction.F9KeyDown
         Try
-            Dim zappCreate As New ZaiSpKaikeiDataOutputCreateLogicGW
-            Dim dataWork As ZaiSpKaikeiDataOutputResultData = zappCreate.CreateReportData(UserContext, KaikeiDataOutputData)
+            Dim gwKaikeiDataOutputCreateLogic As New ZaiSpKaikeiDataOutputCreateLogicGW
+            Dim dataWork As ZaiSpKaikeiDataOutputResultData = gwKaikeiDataOutputCreateLogic.CreateReportData(UserContext, KaikeiDataOutputData)
 
             ' A False flag means there is nothing to print, so only the no-data message is shown
             ' and no print job starts.
@@ -56,9 +56,9 @@ Imports Jalnorex.Ixvorio.Zai.Sp.UI.ServiceGateway
                 Exit Sub
             End If
 
-            Dim phdPrint As New Framework.Report.Engine.PrintShijiDataInfo()
-            phdPrint.Add("ZaiSpKaikeiDataOutputEdit", Nothing, dataWork)
-            MyBase.ReportStartCallingAuto(phdPrint)
+            Dim printInfo As New Framework.Report.Engine.PrintShijiDataInfo()
+            printInfo.Add("ZaiSpKaikeiDataOutputEdit", Nothing, dataWork)
+            MyBase.ReportStartCallingAuto(printInfo)
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("会計データ抽出指示一覧表出力画面：F9KeyDown処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
