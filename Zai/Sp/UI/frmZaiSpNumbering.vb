@@ -429,22 +429,22 @@ Public Class frmZaiSpNumbering
 
         ' Only guide rows of the selected period within the month range count. One closed month
         ' anywhere in the range rejects the whole run.
-        For Each csg As ZaiShiwakeMaisuData In uclShiwakeList.GuideData
+        For Each shiwakeMaisuData As ZaiShiwakeMaisuData In uclShiwakeList.GuideData
 
             ' 処理月数の範囲になる時かつ期区分が一致する時
-            If csg.KiKbn = kiKbn AndAlso _
-                (uclFromMonth.GetTsukisu <= CInt(csg.Tsukisu) AndAlso _
-                 CInt(csg.Tsukisu) <= uclToMonth.GetTsukisu) Then
+            If shiwakeMaisuData.KiKbn = kiKbn AndAlso _
+                (uclFromMonth.GetTsukisu <= CInt(shiwakeMaisuData.Tsukisu) AndAlso _
+                 CInt(shiwakeMaisuData.Tsukisu) <= uclToMonth.GetTsukisu) Then
 
                 ' 確定月を処理対象に使う時にエラーを返す
-                If csg.KakuteiTsukiStatus Then
+                If shiwakeMaisuData.KakuteiTsukiStatus Then
                     Me.CloseProgress()
                     UIUtil.ShowMessage(UserContext, "Zai_Err_ShiwakeKakuteiTsuki")
                     Return False
                 End If
 
                 ' 処理対象になる時の仕訳毎数を加算する 
-                targetCount = targetCount + csg.ShiwakeCount
+                targetCount = targetCount + shiwakeMaisuData.ShiwakeCount
 
             End If
 
