@@ -405,8 +405,8 @@ Public Class frmZaiSpShiwakeJishoZeiritsuChikanSelect
                 If Not Me.ShiwakeKingakuZeroInputKbn Then
                     ' When zero is not allowed, checked rows with an amount of 0 are cleared to
                     ' DBNull rather than rejected.
-                    Dim dveData() As CZaiShiwakeJishoZeiritsuChikanData.C_ZaiShiwakeJishoZeiritsuChikanRow = CType(ChikanData.C_ZaiShiwakeJishoZeiritsuChikan.Select("IsCheck = 1 AND AfterKingaku = 0"), CZaiShiwakeJishoZeiritsuChikanData.C_ZaiShiwakeJishoZeiritsuChikanRow())
-                    For Each row As CZaiShiwakeJishoZeiritsuChikanData.C_ZaiShiwakeJishoZeiritsuChikanRow In dveData
+                    Dim zeroKingakuRows() As CZaiShiwakeJishoZeiritsuChikanData.C_ZaiShiwakeJishoZeiritsuChikanRow = CType(ChikanData.C_ZaiShiwakeJishoZeiritsuChikan.Select("IsCheck = 1 AND AfterKingaku = 0"), CZaiShiwakeJishoZeiritsuChikanData.C_ZaiShiwakeJishoZeiritsuChikanRow())
+                    For Each row As CZaiShiwakeJishoZeiritsuChikanData.C_ZaiShiwakeJishoZeiritsuChikanRow In zeroKingakuRows
                         row.NAfterKingaku = DBNull.Value
                     Next row
                 End If
