@@ -271,8 +271,8 @@ Public Class frmZaiSpShiwakeKakuteiTsukiSettei
 
             ' Any row with both kinds set to 0 sets mainInput. IsBunsanInput then blocks every
             ' button and cell change.
-            Dim drztab() As DataRow = result.ZaiBunsanControlData.M_ZaiBunsanControl.Select("MainInputKbn = 0 AND SubInputKbn = 0")
-            If drztab.Length <> 0 Then
+            Dim drBunsanControl() As DataRow = result.ZaiBunsanControlData.M_ZaiBunsanControl.Select("MainInputKbn = 0 AND SubInputKbn = 0")
+            If drBunsanControl.Length <> 0 Then
                 mainInput = True
             End If
 
@@ -600,7 +600,7 @@ Public Class frmZaiSpShiwakeKakuteiTsukiSettei
         shtShiwakeKakuteiTsuki.Controller.InitCell()
 
         Dim checkColName As String
-        Dim checkComenmoColName As String
+        Dim checkKomonsakiColName As String
 
         ' Indexed by row. Unusable rows stay at the Date default value in the range sent for the
         ' pending-entry count.
@@ -647,12 +647,12 @@ Public Class frmZaiSpShiwakeKakuteiTsukiSettei
 
                 If tsukiData.C_ZaiTsukisu(i).KiKbn = 1 Then
                     checkColName = String.Format("KakuteiTsukiKbn{0}", tsukiData.C_ZaiTsukisu(i).SortNumber)
-                    checkComenmoColName = String.Format("KomonsakiKakuteiTsukiKbn{0}", tsukiData.C_ZaiTsukisu(i).SortNumber)
+                    checkKomonsakiColName = String.Format("KomonsakiKakuteiTsukiKbn{0}", tsukiData.C_ZaiTsukisu(i).SortNumber)
                 Else
                     ' Following-year columns restart at 1, for example SortNumber 14 gives
                     ' KakuteiTsukiKbnYoku1.
                     checkColName = String.Format("KakuteiTsukiKbnYoku{0}", tsukiData.C_ZaiTsukisu(i).SortNumber - KessanTsuki)
-                    checkComenmoColName = String.Format("KomonsakiKakuteiTsukiKbnYoku{0}", tsukiData.C_ZaiTsukisu(i).SortNumber - KessanTsuki)
+                    checkKomonsakiColName = String.Format("KomonsakiKakuteiTsukiKbnYoku{0}", tsukiData.C_ZaiTsukisu(i).SortNumber - KessanTsuki)
                 End If
 
                 If NullReplace.NBool(shiwakeKakuteiTsukiDataRow(checkColName)) = True Then
@@ -661,7 +661,7 @@ Public Class frmZaiSpShiwakeKakuteiTsukiSettei
                     shtShiwakeKakuteiTsuki(1, i).Enabled = False
                 End If
 
-                If NullReplace.NBool(shiwakeKakuteiTsukiDataRow(checkComenmoColName)) = True Then
+                If NullReplace.NBool(shiwakeKakuteiTsukiDataRow(checkKomonsakiColName)) = True Then
                     shtShiwakeKakuteiTsuki(1, i).Value = 1
                 End If
             Else
@@ -691,7 +691,7 @@ Public Class frmZaiSpShiwakeKakuteiTsukiSettei
     ''' <remarks></remarks>
     Private Sub GetData()
         Dim checkColName As String
-        Dim checkComenmoColName As String
+        Dim checkKomonsakiColName As String
         Dim shiwakeKakuteiTsukiDataRow As ZaiShiwakeKakuteiTsukiData.M_ZaiShiwakeKakuteiTsukiRow = ShiwakeKakuteiTsuki.M_ZaiShiwakeKakuteiTsuki(0)
         Dim tsuki As Integer = 0
 
@@ -703,10 +703,10 @@ Public Class frmZaiSpShiwakeKakuteiTsukiSettei
             tsuki = tsuki + 1
             If tsuki <= 13 Then
                 checkColName = String.Format("KakuteiTsukiKbn{0}", tsuki)
-                checkComenmoColName = String.Format("KomonsakiKakuteiTsukiKbn{0}", tsuki)
+                checkKomonsakiColName = String.Format("KomonsakiKakuteiTsukiKbn{0}", tsuki)
             Else
                 checkColName = String.Format("KakuteiTsukiKbnYoku{0}", tsuki - KessanTsuki)
-                checkComenmoColName = String.Format("KomonsakiKakuteiTsukiKbnYoku{0}", tsuki - KessanTsuki)
+                checkKomonsakiColName = String.Format("KomonsakiKakuteiTsukiKbnYoku{0}", tsuki - KessanTsuki)
             End If
 
             ' Column 0 is disabled only on unusable rows, so those rows keep their stored values.
@@ -719,9 +719,9 @@ Public Class frmZaiSpShiwakeKakuteiTsukiSettei
                 End If
 
                 If CInt(shtShiwakeKakuteiTsuki(1, cnt).Value) = CheckON Then
-                    shiwakeKakuteiTsukiDataRow(checkComenmoColName) = True
+                    shiwakeKakuteiTsukiDataRow(checkKomonsakiColName) = True
                 Else
-                    shiwakeKakuteiTsukiDataRow(checkComenmoColName) = False
+                    shiwakeKakuteiTsukiDataRow(checkKomonsakiColName) = False
                 End If
             End If
         Next
