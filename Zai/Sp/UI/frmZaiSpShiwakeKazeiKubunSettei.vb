@@ -263,17 +263,17 @@ Public Class frmZaiSpShiwakeKazeiKubunSettei
                 End If
 
                 'チェック用の月データ作成
-                Dim gets As New List(Of Integer)
+                Dim tsukiList As New List(Of Integer)
                 For i As Integer = Me.uclFromMonth.GetTsukisu To Me.uclToMonth.GetTsukisu
                     Dim tuki As Integer
                     ' Next-year months are sent shifted by 13 and current-year months unchanged,
                     ' so month 3 of the next year goes into the list as 16.
                     tuki = i + If(targetKiKbn = ZaiFwConst.KiKbn.Yokuki, 13, 0)
 
-                    gets.Add(tuki)
+                    tsukiList.Add(tuki)
                 Next
                 'SelecterGetsujiテーブル更新
-                If New Zai.Fw.UI.ServiceGateway.ZaiFwCommonLogicGW().UpdateGetsujiSelecterData(UserContext, gets) = 1 Then
+                If New Zai.Fw.UI.ServiceGateway.ZaiFwCommonLogicGW().UpdateGetsujiSelecterData(UserContext, tsukiList) = 1 Then
 
                     'クローズ
                     CloseProgress()
