@@ -924,7 +924,7 @@ Public Class frmZaiSpShiwakeList
             dgdShiwakeDenpyo.Controller.SetDBValue(New GrapeCity.Win.ElTabelle.MPosition(row, ColumnIndexDay, 0), shiwakeDenpyoKekkaInfo.C_ZaiShiwakeSearchKekkaInfo(row).DenpyoDate.Day)
 
             ' 借方リスト表示部門名
-            Dim kariBuConsultationCode As String      ' 表示名称
+            Dim kariHyojiName As String      ' 表示名称
 
             ' Without a department code the name is shown as is. With one, the name is cut and
             ' padded so the code after the space starts at the same place.
@@ -933,21 +933,21 @@ Public Class frmZaiSpShiwakeList
             Else
                 ' 部門コードがある場合
                 '借方リスト表示部門名を12文字まで取得
-                kariBuConsultationCode = Jalnorex.Ixvorio.Framework.Library.Strings.StringDivide(shiwakeDenpyoKekkaInfo.C_ZaiShiwakeSearchKekkaInfo(row).KariHyojiName, 1, 12)(0)
+                kariHyojiName = Jalnorex.Ixvorio.Framework.Library.Strings.StringDivide(shiwakeDenpyoKekkaInfo.C_ZaiShiwakeSearchKekkaInfo(row).KariHyojiName, 1, 12)(0)
 
                 ' 半角の場合，頭から12文字まで取る。但し文字列の長さが12未満の場合、空白を付ける
-                If GetByteCount(kariBuConsultationCode) < 12 Then
+                If GetByteCount(kariHyojiName) < 12 Then
                     ' 空白を付ける「名称」
-                    kariBuConsultationCode = Jalnorex.Ixvorio.Framework.Library.Strings.EqualizeText(kariBuConsultationCode, 12)
+                    kariHyojiName = Jalnorex.Ixvorio.Framework.Library.Strings.EqualizeText(kariHyojiName, 12)
                 End If
 
                 ' The length check is in Shift_JIS bytes: a 6-character full-width name is already
                 ' 12 bytes and gets no padding.
-                dgdShiwakeDenpyo.Controller.SetDBValue(New GrapeCity.Win.ElTabelle.MPosition(row, ColumnIndexKariHyojiName, 0), kariBuConsultationCode + " " + shiwakeDenpyoKekkaInfo.C_ZaiShiwakeSearchKekkaInfo(row).KariBumonCode)
+                dgdShiwakeDenpyo.Controller.SetDBValue(New GrapeCity.Win.ElTabelle.MPosition(row, ColumnIndexKariHyojiName, 0), kariHyojiName + " " + shiwakeDenpyoKekkaInfo.C_ZaiShiwakeSearchKekkaInfo(row).KariBumonCode)
             End If
 
             ' 貸方リスト表示部門名
-            Dim kashiBuConsultationCode As String     ' 表示名称
+            Dim kashiHyojiName As String     ' 表示名称
 
             ' Same layout as the debit side.
             If shiwakeDenpyoKekkaInfo.C_ZaiShiwakeSearchKekkaInfo(row).KashiBumonCode.Equals(String.Empty) Then
@@ -955,15 +955,15 @@ Public Class frmZaiSpShiwakeList
             Else
                 ' 部門コードがある場合
                 ' 貸方リスト表示部門名を12文字まで取得
-                kashiBuConsultationCode = Jalnorex.Ixvorio.Framework.Library.Strings.StringDivide(shiwakeDenpyoKekkaInfo.C_ZaiShiwakeSearchKekkaInfo(row).KashiHyojiName, 1, 12)(0)
+                kashiHyojiName = Jalnorex.Ixvorio.Framework.Library.Strings.StringDivide(shiwakeDenpyoKekkaInfo.C_ZaiShiwakeSearchKekkaInfo(row).KashiHyojiName, 1, 12)(0)
 
                 ' 半角の場合，頭から12文字まで取る。但し文字列の長さが12未満の場合、空白を付ける
-                If GetByteCount(kashiBuConsultationCode) < 12 Then
+                If GetByteCount(kashiHyojiName) < 12 Then
                     ' 空白を付ける「名称」
-                    kashiBuConsultationCode = Jalnorex.Ixvorio.Framework.Library.Strings.EqualizeText(kashiBuConsultationCode, 12)
+                    kashiHyojiName = Jalnorex.Ixvorio.Framework.Library.Strings.EqualizeText(kashiHyojiName, 12)
                 End If
 
-                dgdShiwakeDenpyo.Controller.SetDBValue(New GrapeCity.Win.ElTabelle.MPosition(row, ColumnIndexKashiHyojiName, 0), kashiBuConsultationCode + " " + shiwakeDenpyoKekkaInfo.C_ZaiShiwakeSearchKekkaInfo(row).KashiBumonCode)
+                dgdShiwakeDenpyo.Controller.SetDBValue(New GrapeCity.Win.ElTabelle.MPosition(row, ColumnIndexKashiHyojiName, 0), kashiHyojiName + " " + shiwakeDenpyoKekkaInfo.C_ZaiShiwakeSearchKekkaInfo(row).KashiBumonCode)
             End If
 
         Next
