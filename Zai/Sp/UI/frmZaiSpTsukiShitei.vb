@@ -203,13 +203,13 @@ Partial Public Class frmZaiSpTsukiShitei
                         ' Keeps the rows of the chosen term inside the month range that are not
                         ' finalized. A range is rejected only when every month in it is finalized,
                         ' so a partly finalized range still passes.
-                        Dim fOOD As CZaiTsukisuExpansionData.C_ZaiTsukisuExpansionRow() = CType(expansionData.TsukisuExpansionDs.C_ZaiTsukisuExpansion.Select(
+                        Dim tsukisuExpansionRows As CZaiTsukisuExpansionData.C_ZaiTsukisuExpansionRow() = CType(expansionData.TsukisuExpansionDs.C_ZaiTsukisuExpansion.Select(
                         String.Format("KiKbn = {0} AND ({1}  <= Tsukisu AND Tsukisu <= {2}) AND KakuteiTsukiStatus = False", senntakuKikbn, uclFromDenpyoMonth.GetTsukisu, uclToDenpyoMonth.GetTsukisu)),
                         CZaiTsukisuExpansionData.C_ZaiTsukisuExpansionRow())
 
                         '変換し、配列にいれいれる
                         '最終抽出仕訳月度が仮確定のものでない場合に処理を行う
-                        If fOOD.Length <> 0 Then
+                        If tsukisuExpansionRows.Length <> 0 Then
 
                             '仕訳検索年度、月度用に各年月度からの日付を取得する
 
