@@ -199,7 +199,7 @@ Public Class ZaiSwSuitochoInputLogic
             End If
         End If
 
-        Dim KaiakuNumber As Decimal = appointmentZandaka.AppointmentZandaka
+        Dim KisanZandaka As Decimal = appointmentZandaka.AppointmentZandaka
 
         'カーソル行の指定勘定科目による金額加算
         Dim ChoboKamokuKingaku As Decimal = 0D
@@ -458,7 +458,7 @@ Public Class ZaiSwSuitochoInputLogic
         tannitsuDs.Dispose()
         ' Example: base 100,000, ledger-side total 30,000 and opposite-side total 12,000 give
         ' 118,000.
-        Return KaiakuNumber + ChoboKamokuKingaku - ChoboKamokuAiteKingaku
+        Return KisanZandaka + ChoboKamokuKingaku - ChoboKamokuAiteKingaku
     End Function
 
     ''' <summary>
