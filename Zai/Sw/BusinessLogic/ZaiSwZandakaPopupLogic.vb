@@ -266,10 +266,10 @@ Public Class ZaiSwZandakaPopupLogic
             ' Each matching entry is applied only to the current row, not through
             ' ProcZandakaCalc.
             For Each dRow As CZaiTannitsuInfoData.C_ZaiTannitsuInfoRow In zaiShiwakeDenpyoData.C_ZaiTannitsuInfo.Select(sbWhere.ToString())
-                Dim zahyoTannitsu As ZandakaPopupCalcResult
-                zahyoTannitsu = GetTannitsuZandaka(dRow, shohizeiInfo, keikasochiSeikyuKbnList)
+                Dim calcResult As ZandakaPopupCalcResult
+                calcResult = GetTannitsuZandaka(dRow, shohizeiInfo, keikasochiSeikyuKbnList)
 
-                SetZandakaPopupRecord(True, zahyoTannitsu, zandakapopupRow, kariukeShohizeiNaibuID, karibaraiShohizeiNaibuID)
+                SetZandakaPopupRecord(True, calcResult, zandakapopupRow, kariukeShohizeiNaibuID, karibaraiShohizeiNaibuID)
             Next
         Next
 
