@@ -221,17 +221,17 @@ Partial Public Class ZaiSwCheckListStandardOutputEdit
         Dim rowCnt2 As Integer
         Dim groupFooterCnt As Integer
         Dim kaipageCnt As Integer
-        Dim garbageCnt As Integer
-        Dim garbageCnt2 As Integer
+        Dim addPageCnt As Integer
+        Dim headerRowCnt As Integer
         rowCnt = tsukibetsunashiTable(0, 0)
         rowCnt2 = pageRowCnt2
         kaipageCnt = 0
-        garbageCnt = 0
-        garbageCnt2 = 0
+        addPageCnt = 0
+        headerRowCnt = 0
         ' In continuous mode, one row per page is held back for the group header that repeats on
         ' each new page.
         If customInfo.MonthKaiPage.Equals("0") Then
-            garbageCnt2 = 1
+            headerRowCnt = 1
         End If
 
         '月別無しデ―タテーブル作成
@@ -244,17 +244,17 @@ Partial Public Class ZaiSwCheckListStandardOutputEdit
             kaipageCnt = 0
             If rowCnt <> 0 Then
                 ' A page that was filled exactly starts the month on a fresh page.
-                If rowCnt2 = 0 OrElse rowCnt2 - garbageCnt2 = 0 Then
-                    rowCnt2 = pageRowCnt2 - rowCnt - garbageCnt2
+                If rowCnt2 = 0 OrElse rowCnt2 - headerRowCnt = 0 Then
+                    rowCnt2 = pageRowCnt2 - rowCnt - headerRowCnt
                 Else
-                    rowCnt2 = rowCnt2 - rowCnt - garbageCnt2
+                    rowCnt2 = rowCnt2 - rowCnt - headerRowCnt
                 End If
                 If rowCnt2 < 0 Then
                     ' Each pass adds one more page to the month. Example: 21 per page, 30 rows, 1
                     ' reserved row: 21 - 30 - 1 = -10, and one pass gives -10 + 20 = 10.
                     While 0 > rowCnt2
-                        rowCnt2 = rowCnt2 + pageRowCnt2 - garbageCnt2
-                        garbageCnt = garbageCnt + 1
+                        rowCnt2 = rowCnt2 + pageRowCnt2 - headerRowCnt
+                        addPageCnt = addPageCnt + 1
                     End While
                 End If
                 ' The footer has to fit into what is left. If it does not, it moves to a new page,
@@ -262,18 +262,18 @@ Partial Public Class ZaiSwCheckListStandardOutputEdit
                 If 0 < rowCnt2 AndAlso 0 <= rowCnt2 - groupFooterCnt Then
                     rowCnt2 = rowCnt2 - groupFooterCnt
                 Else
-                    rowCnt2 = pageRowCnt2 - groupFooterCnt - garbageCnt2
+                    rowCnt2 = pageRowCnt2 - groupFooterCnt - headerRowCnt
                     kaipageCnt = 1
-                    garbageCnt = garbageCnt + 1
+                    addPageCnt = addPageCnt + 1
                 End If
-                If garbageCnt = 0 Then
+                If addPageCnt = 0 Then
                     tsukibetsunashiTable(i, 1) = -1
                 Else
-                    tsukibetsunashiTable(i, 1) = garbageCnt + 1
+                    tsukibetsunashiTable(i, 1) = addPageCnt + 1
                 End If
                 tsukibetsunashiTable(i, 2) = kaipageCnt
             End If
-            garbageCnt = 0
+            addPageCnt = 0
             If table(i) Is Nothing Then
 
                 table(i) = New Hashtable
