@@ -250,25 +250,25 @@ Public Class ZaiSwShiwakeCheckListControl
             dgdShiwakeErrorList.DataSource = CheckListData.C_ZaiShiwakeSearchKekkaInfo
 
 
-            Dim curxKekkaRow As CZaiShiwakeSearchKekkaInfoData.C_ZaiShiwakeSearchKekkaInfoRow = Nothing
+            Dim kekkaRow As CZaiShiwakeSearchKekkaInfoData.C_ZaiShiwakeSearchKekkaInfoRow = Nothing
             Dim clipnoteImage As String = String.Empty
             Dim fintechImage As String = String.Empty
 
             ' Grid row i is written from data row i, so the grid must keep the table's row
             ' order; GetSelectedSerialNumber relies on the same order.
             For i As Integer = 0 To CheckListData.C_ZaiShiwakeSearchKekkaInfo.Count - 1 Step 1
-                curxKekkaRow = CheckListData.C_ZaiShiwakeSearchKekkaInfo(i)
+                kekkaRow = CheckListData.C_ZaiShiwakeSearchKekkaInfo(i)
 
-                Me.dgdShiwakeErrorList.SetDBValue(New GrapeCity.Win.ElTabelle.MPosition(i, 2, 1), Me.GetShiwakeDenpyoExtensionIconTypeValue(curxKekkaRow.SerialNumber))
+                Me.dgdShiwakeErrorList.SetDBValue(New GrapeCity.Win.ElTabelle.MPosition(i, 2, 1), Me.GetShiwakeDenpyoExtensionIconTypeValue(kekkaRow.SerialNumber))
 
                 ' A null date leaves the month and day cells empty.
-                If Not curxKekkaRow.IsDenpyoDateNull Then
-                    Me.dgdShiwakeErrorList.SetDBValue(New GrapeCity.Win.ElTabelle.MPosition(i, 3), curxKekkaRow.DenpyoDate.Month)
-                    Me.dgdShiwakeErrorList.SetDBValue(New GrapeCity.Win.ElTabelle.MPosition(i, 4), curxKekkaRow.DenpyoDate.Day)
+                If Not kekkaRow.IsDenpyoDateNull Then
+                    Me.dgdShiwakeErrorList.SetDBValue(New GrapeCity.Win.ElTabelle.MPosition(i, 3), kekkaRow.DenpyoDate.Month)
+                    Me.dgdShiwakeErrorList.SetDBValue(New GrapeCity.Win.ElTabelle.MPosition(i, 4), kekkaRow.DenpyoDate.Day)
                 End If
 
-                Me.dgdShiwakeErrorList.SetDBValue(New GrapeCity.Win.ElTabelle.MPosition(i, 6), CreateKomokuNameValue(curxKekkaRow.KariBumonCode, curxKekkaRow.KariHyojiName))
-                Me.dgdShiwakeErrorList.SetDBValue(New GrapeCity.Win.ElTabelle.MPosition(i, 9), CreateKomokuNameValue(curxKekkaRow.KashiBumonCode, curxKekkaRow.KashiHyojiName))
+                Me.dgdShiwakeErrorList.SetDBValue(New GrapeCity.Win.ElTabelle.MPosition(i, 6), CreateKomokuNameValue(kekkaRow.KariBumonCode, kekkaRow.KariHyojiName))
+                Me.dgdShiwakeErrorList.SetDBValue(New GrapeCity.Win.ElTabelle.MPosition(i, 9), CreateKomokuNameValue(kekkaRow.KashiBumonCode, kekkaRow.KashiHyojiName))
 
             Next
         Finally
