@@ -1003,15 +1003,15 @@ Public Class frmZaiSwCheckListOutput
 
         Dim DataList As Framework.Data.UserInfoResultData()
 
-        Using commtee As Fw.Data.CmmKomonsakiInfoData = _
+        Using komonsakiInfoData As Fw.Data.CmmKomonsakiInfoData = _
             New Fw.UI.ServiceGateway.ZaiFwKomonsakiInfoLogicGW().GetKomonsakiInfoData(Me.UserContext)
 
             '親顧問先ではない場合は親顧問先のIDを取得する
-            If commtee.M_CmmKomonsakiInfo(0).ParentKbn = False Then
+            If komonsakiInfoData.M_CmmKomonsakiInfo(0).ParentKbn = False Then
                 Dim svcHoujin As New Framework.UI.ServiceGateway.FwkKomonsakiUtilLogicGW
 
                 komonsakiID = svcHoujin.GetKomonsakiID(UserContext, _
-                                                       commtee.M_CmmKomonsakiInfo(0).ParentNaibuID)
+                                                       komonsakiInfoData.M_CmmKomonsakiInfo(0).ParentNaibuID)
             End If
         End Using
 
