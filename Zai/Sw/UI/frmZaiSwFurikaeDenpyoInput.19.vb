@@ -495,7 +495,7 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
         Dim retval As Integer
         Dim denpyoDateErrInfo As DenpyoDateErr
         Dim denpyoDateExInt As Integer = 0
-        Dim gs As String
+        Dim denpyoDateFilter As String
 
         denpyoDateErrInfo = CheckDenpyoDate()
 
@@ -539,10 +539,10 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
 
         ' The start is set to 00:00:00 and the end to 23:59:59, so every row dated on the last day
         ' is included.
-        gs = String.Format("'{0}' <= DenpyoDate AND DenpyoDate <= '{1}'", eTyokugoTsukiFrom.ToString("yyyy/MM/dd 00:00:00"), eTyokugoTsukiTo.ToString("yyyy/MM/dd 23:59:59"))
+        denpyoDateFilter = String.Format("'{0}' <= DenpyoDate AND DenpyoDate <= '{1}'", eTyokugoTsukiFrom.ToString("yyyy/MM/dd 00:00:00"), eTyokugoTsukiTo.ToString("yyyy/MM/dd 23:59:59"))
 
         ' Only rows with DeleteKbn 0, the same KessanKbn and a date inside the range count.
-        retval = NInt(ShiwakeInterfaceData.TannitsuInfoDs.C_ZaiTannitsuInfo.Compute("MAX(DenpyoNumber)", String.Format("DeleteKbn = 0 AND {0} AND {1}", denpyoKessanKbnFilter, gs)))
+        retval = NInt(ShiwakeInterfaceData.TannitsuInfoDs.C_ZaiTannitsuInfo.Compute("MAX(DenpyoNumber)", String.Format("DeleteKbn = 0 AND {0} AND {1}", denpyoKessanKbnFilter, denpyoDateFilter)))
 
         ' 999999 is treated as the last number, so numbering restarts at 1. A maximum of 41 gives
         ' 42.
