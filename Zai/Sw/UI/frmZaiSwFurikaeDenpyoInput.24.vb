@@ -511,7 +511,7 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
         Dim targetDenpyoNo As Integer
         Dim targetDenpyoDate As DateTime = Nothing
         Dim targetKessanKbn As String
-        Dim IsKanzei As Boolean
+        Dim isMenzei As Boolean
         Dim shoriKanriIDs() As Integer
 
         If isChangeKey OrElse (denpyoHeader Is Nothing AndAlso Me.txtNo.DBValue Is System.DBNull.Value) Then
@@ -564,8 +564,8 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
                 targetDenpyoDate = denpyoHeader.DenpyoDate
                 targetKessanKbn = denpyoHeader.KessanKbn
             End If
-            IsKanzei = ShohizeiSetting.GetShohizeiSetting(targetDenpyoDate).IsMenzei
-            FurikaeData = New ServiceGateway.ZaiSwFurikaeDenpyoLogicGW().ConvertTannitsuToFukugo(Me.UserContext, ShiwakeInterfaceData.TannitsuInfoDs, targetDenpyoNo, targetDenpyoDate, targetKessanKbn, Me.BasicInfoData.M_ZaiBasicInfo(0).DelDenpyoDispKbn, shoriKanriIDs, ShokutiKamokuNaibuID, IsKanzei)
+            isMenzei = ShohizeiSetting.GetShohizeiSetting(targetDenpyoDate).IsMenzei
+            FurikaeData = New ServiceGateway.ZaiSwFurikaeDenpyoLogicGW().ConvertTannitsuToFukugo(Me.UserContext, ShiwakeInterfaceData.TannitsuInfoDs, targetDenpyoNo, targetDenpyoDate, targetKessanKbn, Me.BasicInfoData.M_ZaiBasicInfo(0).DelDenpyoDispKbn, shoriKanriIDs, ShokutiKamokuNaibuID, isMenzei)
 
             ' The header takes the month and day from the resolved date, so month 13 must already
             ' be reflected in that date.
