@@ -79,79 +79,79 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
                 Dim lastIndex As Integer = 0
                 Dim hasRemoveRow = False
                 For Each tmpRow In zaiFurikaeRows
-                    Dim roCRow As CZaiFurikaeInfoData.C_ZaiFurikaeInfoRow = Nothing
+                    Dim nextRow As CZaiFurikaeInfoData.C_ZaiFurikaeInfoRow = Nothing
                     ' The element at lastIndex + 1 is treated as the line directly below
-                    ' tmpRow. roCRow stays Nothing on the last element or when the next line
+                    ' tmpRow. nextRow stays Nothing on the last element or when the next line
                     ' is not TanitsuOmote, and that marks tmpRow as the end of the shifted
                     ' run.
                     If lastIndex + 1 < zaiFurikaeRows.Length Then
                         If zaiFurikaeRows(lastIndex + 1).TanitsuFukugoKbn =
                            Fw.ZaiFwEnum.TanitsuFukugo.TanitsuOmote Then
-                            roCRow = zaiFurikaeRows(lastIndex + 1)
+                            nextRow = zaiFurikaeRows(lastIndex + 1)
                         End If
                     End If
                     If tmpRow.TanitsuFukugoKbn = Fw.ZaiFwEnum.TanitsuFukugo.TanitsuOmote Then
-                        If roCRow IsNot Nothing Then
+                        If nextRow IsNot Nothing Then
                             If InputType = TorihikiType.FukugoKari Then
-                                tmpRow.NKariTanitsuUIKanriID = roCRow.NKariTanitsuUIKanriID
-                                tmpRow.NKariDeleteKbn = roCRow.NKariDeleteKbn
-                                tmpRow.NKariInputSortNumber = roCRow.NKariInputSortNumber
-                                tmpRow.NKariKamokuNaibuID = roCRow.NKariKamokuNaibuID
-                                tmpRow.NKariHojoNaibuID = roCRow.NKariHojoNaibuID
-                                tmpRow.NKariBumonNaibuID = roCRow.NKariBumonNaibuID
-                                tmpRow.NKariKamokuCode = roCRow.NKariKamokuCode
-                                tmpRow.NKariHojoCode = roCRow.NKariHojoCode
-                                tmpRow.NKariBumonCode = roCRow.NKariBumonCode
-                                tmpRow.NKariInputKbn = roCRow.NKariInputKbn
-                                tmpRow.NKariZeiritsuKbn = roCRow.NKariZeiritsuKbn
-                                tmpRow.NKariKazeiKbn = roCRow.NKariKazeiKbn
-                                tmpRow.NKariSeikyuKbn = roCRow.NKariSeikyuKbn
-                                tmpRow.NKariKamokuName = roCRow.NKariKamokuName
-                                tmpRow.NKariHojoName = roCRow.NKariHojoName
-                                tmpRow.NKariInputKbnName = roCRow.NKariInputKbnName
-                                tmpRow.NKariZeiritsuKbnName = roCRow.NKariZeiritsuKbnName
-                                tmpRow.NKariKazeiKbnName = roCRow.NKariKazeiKbnName
-                                tmpRow.NKariSeikyuKbnCode = roCRow.NKariSeikyuKbnCode
-                                tmpRow.NKariSeikyuKbnName = roCRow.NKariSeikyuKbnName
-                                tmpRow.NKariShohizeiTorihikiKbn = roCRow.NKariShohizeiTorihikiKbn
-                                tmpRow.NKariShohizeiKingaku = roCRow.NKariShohizeiKingaku
-                                tmpRow.NKariKingaku = roCRow.NKariKingaku
-                                tmpRow.NKariTekiyo = roCRow.NKariTekiyo
-                                tmpRow.NKariKakuninMarkName = roCRow.NKariKakuninMarkName
-                                tmpRow.NKariFusenColorKbn = roCRow.NKariFusenColorKbn
-                                tmpRow.NKariTokureiName = roCRow.NKariTokureiName
-                                tmpRow.NKariIsZeigakuOverWrite = roCRow.NKariIsZeigakuOverWrite
-                                tmpRow.NKariIsZeigakuDenpyoOmit = roCRow.NKariIsZeigakuDenpyoOmit
+                                tmpRow.NKariTanitsuUIKanriID = nextRow.NKariTanitsuUIKanriID
+                                tmpRow.NKariDeleteKbn = nextRow.NKariDeleteKbn
+                                tmpRow.NKariInputSortNumber = nextRow.NKariInputSortNumber
+                                tmpRow.NKariKamokuNaibuID = nextRow.NKariKamokuNaibuID
+                                tmpRow.NKariHojoNaibuID = nextRow.NKariHojoNaibuID
+                                tmpRow.NKariBumonNaibuID = nextRow.NKariBumonNaibuID
+                                tmpRow.NKariKamokuCode = nextRow.NKariKamokuCode
+                                tmpRow.NKariHojoCode = nextRow.NKariHojoCode
+                                tmpRow.NKariBumonCode = nextRow.NKariBumonCode
+                                tmpRow.NKariInputKbn = nextRow.NKariInputKbn
+                                tmpRow.NKariZeiritsuKbn = nextRow.NKariZeiritsuKbn
+                                tmpRow.NKariKazeiKbn = nextRow.NKariKazeiKbn
+                                tmpRow.NKariSeikyuKbn = nextRow.NKariSeikyuKbn
+                                tmpRow.NKariKamokuName = nextRow.NKariKamokuName
+                                tmpRow.NKariHojoName = nextRow.NKariHojoName
+                                tmpRow.NKariInputKbnName = nextRow.NKariInputKbnName
+                                tmpRow.NKariZeiritsuKbnName = nextRow.NKariZeiritsuKbnName
+                                tmpRow.NKariKazeiKbnName = nextRow.NKariKazeiKbnName
+                                tmpRow.NKariSeikyuKbnCode = nextRow.NKariSeikyuKbnCode
+                                tmpRow.NKariSeikyuKbnName = nextRow.NKariSeikyuKbnName
+                                tmpRow.NKariShohizeiTorihikiKbn = nextRow.NKariShohizeiTorihikiKbn
+                                tmpRow.NKariShohizeiKingaku = nextRow.NKariShohizeiKingaku
+                                tmpRow.NKariKingaku = nextRow.NKariKingaku
+                                tmpRow.NKariTekiyo = nextRow.NKariTekiyo
+                                tmpRow.NKariKakuninMarkName = nextRow.NKariKakuninMarkName
+                                tmpRow.NKariFusenColorKbn = nextRow.NKariFusenColorKbn
+                                tmpRow.NKariTokureiName = nextRow.NKariTokureiName
+                                tmpRow.NKariIsZeigakuOverWrite = nextRow.NKariIsZeigakuOverWrite
+                                tmpRow.NKariIsZeigakuDenpyoOmit = nextRow.NKariIsZeigakuDenpyoOmit
                             Else
-                                tmpRow.NKashiTanitsuUIKanriID = roCRow.NKashiTanitsuUIKanriID
-                                tmpRow.NKashiDeleteKbn = roCRow.NKashiDeleteKbn
-                                tmpRow.NKashiInputSortNumber = roCRow.NKashiInputSortNumber
-                                tmpRow.NKashiKamokuNaibuID = roCRow.NKashiKamokuNaibuID
-                                tmpRow.NKashiHojoNaibuID = roCRow.NKashiHojoNaibuID
-                                tmpRow.NKashiBumonNaibuID = roCRow.NKashiBumonNaibuID
-                                tmpRow.NKashiKamokuCode = roCRow.NKashiKamokuCode
-                                tmpRow.NKashiHojoCode = roCRow.NKashiHojoCode
-                                tmpRow.NKashiBumonCode = roCRow.NKashiBumonCode
-                                tmpRow.NKashiInputKbn = roCRow.NKashiInputKbn
-                                tmpRow.NKashiZeiritsuKbn = roCRow.NKashiZeiritsuKbn
-                                tmpRow.NKashiKazeiKbn = roCRow.NKashiKazeiKbn
-                                tmpRow.NKashiSeikyuKbn = roCRow.NKashiSeikyuKbn
-                                tmpRow.NKashiKamokuName = roCRow.NKashiKamokuName
-                                tmpRow.NKashiHojoName = roCRow.NKashiHojoName
-                                tmpRow.NKashiInputKbnName = roCRow.NKashiInputKbnName
-                                tmpRow.NKashiZeiritsuKbnName = roCRow.NKashiZeiritsuKbnName
-                                tmpRow.NKashiKazeiKbnName = roCRow.NKashiKazeiKbnName
-                                tmpRow.NKashiSeikyuKbnCode = roCRow.NKashiSeikyuKbnCode
-                                tmpRow.NKashiSeikyuKbnName = roCRow.NKashiSeikyuKbnName
-                                tmpRow.NKashiShohizeiTorihikiKbn = roCRow.NKashiShohizeiTorihikiKbn
-                                tmpRow.NKashiShohizeiKingaku = roCRow.NKashiShohizeiKingaku
-                                tmpRow.NKashiKingaku = roCRow.NKashiKingaku
-                                tmpRow.NKashiTekiyo = roCRow.NKashiTekiyo
-                                tmpRow.NKashiKakuninMarkName = roCRow.NKashiKakuninMarkName
-                                tmpRow.NKashiFusenColorKbn = roCRow.NKashiFusenColorKbn
-                                tmpRow.NKashiTokureiName = roCRow.NKashiTokureiName
-                                tmpRow.NKashiIsZeigakuOverWrite = roCRow.NKashiIsZeigakuOverWrite
-                                tmpRow.NKashiIsZeigakuDenpyoOmit = roCRow.NKashiIsZeigakuDenpyoOmit
+                                tmpRow.NKashiTanitsuUIKanriID = nextRow.NKashiTanitsuUIKanriID
+                                tmpRow.NKashiDeleteKbn = nextRow.NKashiDeleteKbn
+                                tmpRow.NKashiInputSortNumber = nextRow.NKashiInputSortNumber
+                                tmpRow.NKashiKamokuNaibuID = nextRow.NKashiKamokuNaibuID
+                                tmpRow.NKashiHojoNaibuID = nextRow.NKashiHojoNaibuID
+                                tmpRow.NKashiBumonNaibuID = nextRow.NKashiBumonNaibuID
+                                tmpRow.NKashiKamokuCode = nextRow.NKashiKamokuCode
+                                tmpRow.NKashiHojoCode = nextRow.NKashiHojoCode
+                                tmpRow.NKashiBumonCode = nextRow.NKashiBumonCode
+                                tmpRow.NKashiInputKbn = nextRow.NKashiInputKbn
+                                tmpRow.NKashiZeiritsuKbn = nextRow.NKashiZeiritsuKbn
+                                tmpRow.NKashiKazeiKbn = nextRow.NKashiKazeiKbn
+                                tmpRow.NKashiSeikyuKbn = nextRow.NKashiSeikyuKbn
+                                tmpRow.NKashiKamokuName = nextRow.NKashiKamokuName
+                                tmpRow.NKashiHojoName = nextRow.NKashiHojoName
+                                tmpRow.NKashiInputKbnName = nextRow.NKashiInputKbnName
+                                tmpRow.NKashiZeiritsuKbnName = nextRow.NKashiZeiritsuKbnName
+                                tmpRow.NKashiKazeiKbnName = nextRow.NKashiKazeiKbnName
+                                tmpRow.NKashiSeikyuKbnCode = nextRow.NKashiSeikyuKbnCode
+                                tmpRow.NKashiSeikyuKbnName = nextRow.NKashiSeikyuKbnName
+                                tmpRow.NKashiShohizeiTorihikiKbn = nextRow.NKashiShohizeiTorihikiKbn
+                                tmpRow.NKashiShohizeiKingaku = nextRow.NKashiShohizeiKingaku
+                                tmpRow.NKashiKingaku = nextRow.NKashiKingaku
+                                tmpRow.NKashiTekiyo = nextRow.NKashiTekiyo
+                                tmpRow.NKashiKakuninMarkName = nextRow.NKashiKakuninMarkName
+                                tmpRow.NKashiFusenColorKbn = nextRow.NKashiFusenColorKbn
+                                tmpRow.NKashiTokureiName = nextRow.NKashiTokureiName
+                                tmpRow.NKashiIsZeigakuOverWrite = nextRow.NKashiIsZeigakuOverWrite
+                                tmpRow.NKashiIsZeigakuDenpyoOmit = nextRow.NKashiIsZeigakuDenpyoOmit
                             End If
                         Else
                             ' At the end of the run, the row is dropped if nothing would be
