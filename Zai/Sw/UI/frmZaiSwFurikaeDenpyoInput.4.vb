@@ -249,9 +249,9 @@ Partial Public Class frmZaiSwFurikaeDenpyoInput
 
 
             Dim kessanKbn As String
-            Dim sojiFlag As Boolean = GetsujiSelectorComboSelectItem.Equals(ShoritsukiKbnStringGetsuji)
+            Dim getsujiFlag As Boolean = GetsujiSelectorComboSelectItem.Equals(ShoritsukiKbnStringGetsuji)
 
-            If sojiFlag Then
+            If getsujiFlag Then
                 ' With the monthly item selected, KessanKbn is "1" only when ToTsukiEx is 13 and
                 ' "0" otherwise. Any other selector item always gives "1".
                 If Me.ToTsukiEx = 13 Then
