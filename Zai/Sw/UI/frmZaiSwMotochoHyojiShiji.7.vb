@@ -216,7 +216,7 @@ Partial Public Class frmZaiSwMotochoHyojiShiji
         If optMotoChoKinoKbn1.Checked Then
 
             ' 入力チェックを行う
-            Dim checkholiData As New ZaiSwShiwakeDenpyoErrCheckLogicGW
+            Dim errCheckLogicGW As New ZaiSwShiwakeDenpyoErrCheckLogicGW
 
             ' 起票日Fromの未入力チェック
             If txtFromSearchMonth.DisplayText.Equals(String.Empty) Then
@@ -237,7 +237,7 @@ Partial Public Class frmZaiSwMotochoHyojiShiji
                 Return False
             End If
             '現在設定されている起票月From,To間に　起票月が存在するかをチェックする
-            icheckFromDay = checkholiData.CheckHiduke(Me.UserContext, CType(uclFromMonth.Value, Integer), CType(uclToMonth.Value, Integer), CInt(myDataHolder.KiKbn), CType(txtFromSearchMonth.Value, Integer), CType(txtFromSearchDay.Value, Integer))
+            icheckFromDay = errCheckLogicGW.CheckHiduke(Me.UserContext, CType(uclFromMonth.Value, Integer), CType(uclToMonth.Value, Integer), CInt(myDataHolder.KiKbn), CType(txtFromSearchMonth.Value, Integer), CType(txtFromSearchDay.Value, Integer))
             ' CheckHiduke returns 0 for a date inside the chosen month range, 1 for out of range,
             ' and 2 for an incomplete month or day. Only 0 sets endOfFromGuideDay. Any other value
             ' falls through and leaves it at Date's default.
@@ -297,7 +297,7 @@ Partial Public Class frmZaiSwMotochoHyojiShiji
             End If
 
             '現在設定されている起票月To間に起票月が存在するかチェック
-            icheckToDay = checkholiData.CheckHiduke(Me.UserContext, CType(uclFromMonth.Value, Integer), CType(uclToMonth.Value, Integer), CInt(myDataHolder.KiKbn), CType(txtToSearchMonth.Value, Integer), CType(txtToSearchDay.Value, Integer))
+            icheckToDay = errCheckLogicGW.CheckHiduke(Me.UserContext, CType(uclFromMonth.Value, Integer), CType(uclToMonth.Value, Integer), CInt(myDataHolder.KiKbn), CType(txtToSearchMonth.Value, Integer), CType(txtToSearchDay.Value, Integer))
             Select Case icheckToDay
                 Case 0
                     'OKの場合
@@ -509,7 +509,7 @@ Partial Public Class frmZaiSwMotochoHyojiShiji
     ''' <remarks></remarks>
     Private Sub EvasionValid()
         Dim ucl As ZaiFwTsukiAppointTextEditor = New ZaiFwTsukiAppointTextEditor
-        Dim uclNw As ZaiFwKamokuHojoIDTextEditor = New ZaiFwKamokuHojoIDTextEditor
+        Dim uclKamokuHojo As ZaiFwKamokuHojoIDTextEditor = New ZaiFwKamokuHojoIDTextEditor
         Dim uclBumon As ZaiFwBumonIDTextEditor = New ZaiFwBumonIDTextEditor
         Dim uclK As ZaiFwKazeiKbnTextEditor = New ZaiFwKazeiKbnTextEditor
 
@@ -521,12 +521,12 @@ Partial Public Class frmZaiSwMotochoHyojiShiji
             ucl.UseValid = False
             ucl.Modified = False
         ElseIf TypeOf ActiveControl Is ZaiFwKamokuHojoIDTextEditor Then
-            uclNw = CType(ActiveControl, ZaiFwKamokuHojoIDTextEditor)
+            uclKamokuHojo = CType(ActiveControl, ZaiFwKamokuHojoIDTextEditor)
 
-            uclNw.KamokuUseValid = False
-            uclNw.HojoUseValid = False
-            uclNw.KamokuModified = False
-            uclNw.HojoModified = False
+            uclKamokuHojo.KamokuUseValid = False
+            uclKamokuHojo.HojoUseValid = False
+            uclKamokuHojo.KamokuModified = False
+            uclKamokuHojo.HojoModified = False
         ElseIf TypeOf ActiveControl Is ZaiFwBumonIDTextEditor Then
             uclBumon = CType(ActiveControl, ZaiFwBumonIDTextEditor)
             uclBumon.UseValid = False
