@@ -61,11 +61,11 @@ Partial Public Class frmZaiSwMotochoHyojiShiji
         End If
 
         '税区分
-        Dim ozTaxKbn = New Fw.UI.ServiceGateway.ZaiFwShohizeiKbnLogicGW
+        Dim shohizeiKbnLogicGW = New Fw.UI.ServiceGateway.ZaiFwShohizeiKbnLogicGW
         ' The same target date drives both the tax rate lookup and the billing type master below,
         ' so both describe the same period.
         Dim myTargetDate As DateTime = ZaiFwUIUtil.GetZeiritsuValidDate(Me.UserContext, Me.myDataHolder.KiKbn)
-        Dim res As Fw.Data.ZaiFwZeiritsuListData = ozTaxKbn.GetZeiritsu(Me.UserContext, Me.m_ShiwakeInputBaseDataHolder.Zeiritsu, Me.m_ShiwakeInputBaseDataHolder.BasicInfo.M_ZaiBasicInfo(0).UseBeforeTermNewTax, myTargetDate, myColorSearchShijiData.ColorZeiritsuKbn)
+        Dim res As Fw.Data.ZaiFwZeiritsuListData = shohizeiKbnLogicGW.GetZeiritsu(Me.UserContext, Me.m_ShiwakeInputBaseDataHolder.Zeiritsu, Me.m_ShiwakeInputBaseDataHolder.BasicInfo.M_ZaiBasicInfo(0).UseBeforeTermNewTax, myTargetDate, myColorSearchShijiData.ColorZeiritsuKbn)
 
         ' A missing result or Code 1 both mean no tax rate is selected.
         If (res Is Nothing) OrElse (res.Code = 1) Then
@@ -86,10 +86,10 @@ Partial Public Class frmZaiSwMotochoHyojiShiji
         End If
 
         '請求区分
-        Dim zRes = New Fw.UI.ServiceGateway.ZaiFwSeikyuKbnLogicGW
+        Dim seikyuKbnLogicGW = New Fw.UI.ServiceGateway.ZaiFwSeikyuKbnLogicGW
         ' The master list depends on fiscal year, target date and the two transitional flags. A
         ' code valid in one period may be absent in another and then shows as unset.
-        Dim seikyuKbnMaster As ReadOnlyCollection(Of Fw.Data.ZaiFwSeikyuKbnData) = zRes.GetSeikyuKbnMaster(Me.UserContext,
+        Dim seikyuKbnMaster As ReadOnlyCollection(Of Fw.Data.ZaiFwSeikyuKbnData) = seikyuKbnLogicGW.GetSeikyuKbnMaster(Me.UserContext,
                                                                                                             Me.UserContext.Komonsaki.FromJigyoNendo,
                                                                                                             myTargetDate,
                                                                                                             m_ShiwakeInputBaseDataHolder.BasicInfo.M_ZaiBasicInfo(0).UseKeikasochiOutSide,
@@ -152,11 +152,11 @@ Partial Public Class frmZaiSwMotochoHyojiShiji
         ' A blank entry with value 0 comes first, before the imported-entry sources.
         Me.cboImportShiwake.Items.Add(New GrapeCity.Win.Input.ComboItem(0, Nothing, "", "", 0))
         ' Only rows with KbnNameID 93 are listed.
-        Dim cmaDataRows As DataRow() = m_MotochoHyojiShijiResultData.ZaiKbnNameData.M_ZaiKbnNameInfo.Select("KbnNameID = 93")
-        For Each cmaDataRow As ZaiKbnNameInfoData.M_ZaiKbnNameInfoRow In cmaDataRows
+        Dim kbnRows As DataRow() = m_MotochoHyojiShijiResultData.ZaiKbnNameData.M_ZaiKbnNameInfo.Select("KbnNameID = 93")
+        For Each kbnRow As ZaiKbnNameInfoData.M_ZaiKbnNameInfoRow In kbnRows
             ' KbnNameItemID serves as both the image index in FintechImageList and the item value,
             ' so each ID needs a matching image.
-            Me.cboImportShiwake.Items.Add(New GrapeCity.Win.Input.ComboItem(0, Me.FintechImageList.Images(CInt(cmaDataRow.KbnNameItemID)), cmaDataRow.KbnNameItemName2, "", CInt(cmaDataRow.KbnNameItemID)))
+            Me.cboImportShiwake.Items.Add(New GrapeCity.Win.Input.ComboItem(0, Me.FintechImageList.Images(CInt(kbnRow.KbnNameItemID)), kbnRow.KbnNameItemName2, "", CInt(kbnRow.KbnNameItemID)))
         Next
     End Sub
 
