@@ -516,13 +516,13 @@ Partial Public Class frmZaiSwNikkichoHyojiShiji
         End If
 
         ' 画面共通データ用税率区分マスタ設定
-        Dim ZeiritsuBuff As New ZaiFwShohizeiKbnLogicGW
+        Dim shohizeiKbnLogicGW As New ZaiFwShohizeiKbnLogicGW
         ' null（変換元データなし）   :[] -10:[]前期税率 -11:[]後期税率　　‐100:[]軽減税率
         ' Nullはブランクに変換　その他はマスタから取得
-        Dim CodCalc As DateTime = Zai.Fw.UI.ZaiFwUIUtil.GetZeiritsuValidDate(Me.UserContext, Me.myDataHolder.KiKbn)
+        Dim myTargetDate As DateTime = Zai.Fw.UI.ZaiFwUIUtil.GetZeiritsuValidDate(Me.UserContext, Me.myDataHolder.KiKbn)
         ' This reads row 0 of M_ZaiBasicInfo, so that table must hold at least one row. A Nothing
         ' result or a NotExist code both show no designation.
-        Dim ZeiritsuRec As ZaiFwZeiritsuListData = ZeiritsuBuff.GetZeiritsu(Me.UserContext, Me.m_ShiwakeInputBaseDataHolder.Zeiritsu, Me.m_ShiwakeInputBaseDataHolder.BasicInfo.M_ZaiBasicInfo(0).UseBeforeTermNewTax, CodCalc, tmpColorSearchShijiData.ColorZeiritsuKbn)
+        Dim ZeiritsuRec As ZaiFwZeiritsuListData = shohizeiKbnLogicGW.GetZeiritsu(Me.UserContext, Me.m_ShiwakeInputBaseDataHolder.Zeiritsu, Me.m_ShiwakeInputBaseDataHolder.BasicInfo.M_ZaiBasicInfo(0).UseBeforeTermNewTax, myTargetDate, tmpColorSearchShijiData.ColorZeiritsuKbn)
         If ZeiritsuRec Is Nothing OrElse ZeiritsuRec.Code = EnumResultCode.NotExist Then
             Me.lblColorZeiritsuKbn.Text = "指定なし"
         Else
@@ -542,7 +542,7 @@ Partial Public Class frmZaiSwNikkichoHyojiShiji
         Dim SeikyuKbnMaster As ReadOnlyCollection(Of ZaiFwSeikyuKbnData) = (New ZaiFwSeikyuKbnLogicGW()).GetSeikyuKbnMaster( _
                                                                          Me.UserContext _
                                                                        , Me.UserContext.Komonsaki.FromJigyoNendo _
-                                                                       , CodCalc _
+                                                                       , myTargetDate _
                                                                        , Me.m_ShiwakeInputBaseDataHolder.BasicInfo.M_ZaiBasicInfo(0).UseKeikasochiOutSide _
                                                                        , Me.m_ShiwakeInputBaseDataHolder.BasicInfo.M_ZaiBasicInfo(0).UseKeikasochiKimatsu)
 
