@@ -326,7 +326,7 @@ Partial Public Class frmZaiSwNikkichoInput
                     , GetType(frmZaiSwFurikaeDenpyoInput).Name _
                     , GetType(frmZaiFwMenu).Name}
 
-            Dim icsELoop As Boolean = False
+            Dim isAutoChangeForm As Boolean = False
             ' A silent close skips both the save and the switch of CurrentFormName.
             If Not Me.IsSilentClose Then
                 WriteDB(False)
@@ -335,7 +335,7 @@ Partial Public Class frmZaiSwNikkichoInput
                 ' next screen after this one closes.
                 If MyDataHolder.IsKcMode = False Then
                     MyDataHolder.CurrentFormName = "frmZaiSwNikkichoHyojiShiji"
-                    icsELoop = True
+                    isAutoChangeForm = True
                 End If
 
             End If
