@@ -334,9 +334,9 @@ Partial Public Class frmZaiSwNikkichoInput
         Next
 
         'DB登録処理
-        Dim suitoruLogicGW As New ZaiSwSuitochoLogicGW
+        Dim suitochoLogicGW As New ZaiSwSuitochoLogicGW
         ' The dataset returned by the gateway replaces the screen's copy.
-        Me.ShiwakeInterfaceData.TannitsuInfoDs = suitoruLogicGW.EntryTempTannitsuInfoAddData _
+        Me.ShiwakeInterfaceData.TannitsuInfoDs = suitochoLogicGW.EntryTempTannitsuInfoAddData _
                                                         (Me.UserContext, _
                                                          Me.ShiwakeInterfaceData.TannitsuInfoDs, _
                                                          fromdate, _
@@ -351,8 +351,8 @@ Partial Public Class frmZaiSwNikkichoInput
     Private Sub CallEntryTempTannitsuInfoEditData(Optional ByVal isFusenOnly As Boolean = False)
 
         'DB登録処理
-        Dim suitoruLogicGW As New ZaiSwSuitochoLogicGW
-        Me.ShiwakeInterfaceData.TannitsuInfoDs = suitoruLogicGW.EntryTempTannitsuInfoEditData _
+        Dim suitochoLogicGW As New ZaiSwSuitochoLogicGW
+        Me.ShiwakeInterfaceData.TannitsuInfoDs = suitochoLogicGW.EntryTempTannitsuInfoEditData _
                                                         (Me.UserContext, _
                                                          Me.ShiwakeInterfaceData.TannitsuInfoDs, _
                                                          isFusenOnly)
