@@ -569,10 +569,10 @@ Partial Public Class frmZaiSwRenzokuSearchShiji
         End If
 
         'インボイス機能制限
-        Dim cmKoModoriItem As MenuItem = Me.uclShiwakeMenu.FindShiwakeMenuItem("mnuInvoiceKeikasochi")
+        Dim mnuInvoiceKeikasochi As MenuItem = Me.uclShiwakeMenu.FindShiwakeMenuItem("mnuInvoiceKeikasochi")
 
-        If cmKoModoriItem IsNot Nothing Then
-            cmKoModoriItem.Enabled = False
+        If mnuInvoiceKeikasochi IsNot Nothing Then
+            mnuInvoiceKeikasochi.Enabled = False
 
         End If
     End Sub
