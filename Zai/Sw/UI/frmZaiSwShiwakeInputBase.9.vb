@@ -332,7 +332,7 @@ Partial Public Class frmZaiSwShiwakeInputBase
         End If
 
         Dim iniScreenType As Boolean = False
-        Dim seireDataExtension As ZaiShiwakeDenpyoExtensionData.M_ZaiShiwakeDenpyoExtensionRow = Nothing
+        Dim shiwakeDenpyoExtensionRow As ZaiShiwakeDenpyoExtensionData.M_ZaiShiwakeDenpyoExtensionRow = Nothing
 
         If Me.IsShownReceiptImage Then
             'すでに小窓が出ている場合
@@ -425,7 +425,7 @@ Partial Public Class frmZaiSwShiwakeInputBase
                         nowImageSerialNumber = serialNumber
 
                         iniScreenType = True
-                        seireDataExtension = dr
+                        shiwakeDenpyoExtensionRow = dr
                     End If
                 End If
 
@@ -435,13 +435,13 @@ Partial Public Class frmZaiSwShiwakeInputBase
 
         ' Both values are set only after a fetch returned at least one file, so imageFiles is
         ' assigned here.
-        If iniScreenType AndAlso (seireDataExtension IsNot Nothing) Then
+        If iniScreenType AndAlso (shiwakeDenpyoExtensionRow IsNot Nothing) Then
 
             ' One entry per image page; only the page named by AnalysisPositionY gets
             ' positions. AnalysisPositionY is a 1-based page number, so page 2 writes index 1.
             Dim anaPosition As List(Of String) = Enumerable.Repeat(Of String)(String.Empty, imageFiles.Count).ToList
-            If Not seireDataExtension.IsAnalysisPositionsNull() AndAlso seireDataExtension.AnalysisPositionY > 0 Then
-                anaPosition(seireDataExtension.AnalysisPositionY - 1) = seireDataExtension.AnalysisPositions
+            If Not shiwakeDenpyoExtensionRow.IsAnalysisPositionsNull() AndAlso shiwakeDenpyoExtensionRow.AnalysisPositionY > 0 Then
+                anaPosition(shiwakeDenpyoExtensionRow.AnalysisPositionY - 1) = shiwakeDenpyoExtensionRow.AnalysisPositions
             End If
 
             ' "0" shows a square panel at the left of pnlBaseArea, "1" shows it at the right,
@@ -456,7 +456,7 @@ Partial Public Class frmZaiSwShiwakeInputBase
                 End If
                 Me.pnlImage.Location = New Point(imageLeft, Me.pnlBaseArea.Top)
                 Me.picImage.ImageFiles = imageFiles
-                Me.picImage.Page = seireDataExtension.AnalysisPositionY
+                Me.picImage.Page = shiwakeDenpyoExtensionRow.AnalysisPositionY
                 Me.picImage.AnalysisPosition = anaPosition
                 Me.pnlImage.Visible = True
                 Me.pnlImage.BringToFront()
@@ -472,7 +472,7 @@ Partial Public Class frmZaiSwShiwakeInputBase
                 End If
 
                 Me.frmReciptImage.ImageFiles = imageFiles
-                Me.frmReciptImage.Page = seireDataExtension.AnalysisPositionY
+                Me.frmReciptImage.Page = shiwakeDenpyoExtensionRow.AnalysisPositionY
                 Me.frmReciptImage.AnalysisPosition = anaPosition
                 If isCreateWindow Then
                     ' Before the main load it is shown at once; afterwards it is queued with
