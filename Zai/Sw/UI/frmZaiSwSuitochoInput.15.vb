@@ -75,7 +75,7 @@ Partial Public Class frmZaiSwSuitochoInput
     ''' </summary>
     Private Function IsValidInputDenpyo() As Boolean
 
-        Dim auxiZei As DateTime?
+        Dim targetDate As DateTime?
 
         '明細エリアクリア
         ClearErrorInputArea(False)
@@ -233,8 +233,8 @@ Partial Public Class frmZaiSwSuitochoInput
             End If
         End If
 
-        Dim auxiIsUseShohizei As Boolean = IsUseShohizei(auxiZei)
-        If auxiIsUseShohizei Then
+        Dim isShohizei As Boolean = IsUseShohizei(targetDate)
+        If isShohizei Then
             ' Result codes are grouped by the control to focus: 11/21 tax category, 1/12/22 input
             ' code, 2/13/23 tax rate, 14/24 billing code. Any other code passes.
             Select Case CallKazeiKbnErrCheckLogic(False)
@@ -278,9 +278,9 @@ Partial Public Class frmZaiSwSuitochoInput
         '金額チェック
 
         'エラーメッセージIDの格納先
-        Dim auxiErrMsgID As String = String.Empty
-        Dim auxiMsgArg1 As String = String.Empty
-        Dim auxiMsgArg2 As String = String.Empty
+        Dim errMsgID As String = String.Empty
+        Dim msgArg1 As String = String.Empty
+        Dim msgArg2 As String = String.Empty
 
         '金額チェック
         '入力金額が０円、かつ、入力金額取扱区分が「入力金額０円を禁止する」の場合
@@ -298,9 +298,9 @@ Partial Public Class frmZaiSwSuitochoInput
             '入出金額が同時に未入力の場合
 
             If ShiwakeKingakuZeroInputKbn = False Then
-                auxiErrMsgID = "Zai_Err_DenpyoKingakuZero"
+                errMsgID = "Zai_Err_DenpyoKingakuZero"
             Else
-                auxiErrMsgID = "Zai_Err_KingakuBlank"
+                errMsgID = "Zai_Err_KingakuBlank"
             End If
 
             kingakuTargetCnt = If((nyuShukkinKbn = NyuShukkinType.Nyukin), txtNyukingaku, txtShukkingaku)
@@ -313,29 +313,29 @@ Partial Public Class frmZaiSwSuitochoInput
             End If
 
             If (ShiwakeKingakuZeroInputKbn = False AndAlso kingakuTargetCnt.CalculateValue = 0) Then
-                auxiErrMsgID = "Zai_Err_DenpyoKingakuZero"
+                errMsgID = "Zai_Err_DenpyoKingakuZero"
             ElseIf (ShiwakeKingakuMinusInputKbn = False AndAlso kingakuTargetCnt.CalculateValue < 0) Then
-                auxiErrMsgID = ZaiFwUIUtil.GetDenpyoKingakuMinusErrorID(Me.UserContext)
+                errMsgID = ZaiFwUIUtil.GetDenpyoKingakuMinusErrorID(Me.UserContext)
             End If
         End If
 
-        If auxiErrMsgID.Equals(String.Empty) Then
+        If errMsgID.Equals(String.Empty) Then
 
             ' Above 100,000,000 (exactly 100,000,000 passes), with consumption tax in use, a
             ' billing code whose control code is "2" or "3" and whose remarks are not "80" fails.
             ' If the billing code is not found, it passes.
-            If (auxiIsUseShohizei AndAlso kingakuTargetCnt.CalculateValue > 100000000) Then
-                Dim auxiZeiKbnData As ZaiFwSeikyuKbnData = SeikyuKbnData.FirstOrDefault(Function(o) o.NaibuID = uclAitekataSeikyuKbn.GetSeikyuKbnNaibuID())
-                If auxiZeiKbnData IsNot Nothing Then
-                    Dim auxiKubun1 = auxiZeiKbnData.ControlKbn
-                    Dim auxiKubun2 = auxiZeiKbnData.Remarks
+            If (isShohizei AndAlso kingakuTargetCnt.CalculateValue > 100000000) Then
+                Dim zeiKbnData As ZaiFwSeikyuKbnData = SeikyuKbnData.FirstOrDefault(Function(o) o.NaibuID = uclAitekataSeikyuKbn.GetSeikyuKbnNaibuID())
+                If zeiKbnData IsNot Nothing Then
+                    Dim kubun1 = zeiKbnData.ControlKbn
+                    Dim kubun2 = zeiKbnData.Remarks
 
                     '請求区分の制御区分が「2」「3」かつ備考が「80」以外の場合、金額超過
-                    If (auxiKubun1 = "2" OrElse auxiKubun1 = "3") Then
-                        If (auxiKubun2 <> "80") Then
-                            auxiErrMsgID = "Zai_Err_InvoiceShiireKojoOver"
-                            auxiMsgArg1 = "Total"
-                            auxiMsgArg2 = String.Empty
+                    If (kubun1 = "2" OrElse kubun1 = "3") Then
+                        If (kubun2 <> "80") Then
+                            errMsgID = "Zai_Err_InvoiceShiireKojoOver"
+                            msgArg1 = "Total"
+                            msgArg2 = String.Empty
                         End If
                     End If
 
@@ -345,13 +345,13 @@ Partial Public Class frmZaiSwSuitochoInput
         End If
 
         ' One exit for all amount errors, so the control chosen above is marked and focused.
-        If Not auxiErrMsgID.Equals(String.Empty) Then
+        If Not errMsgID.Equals(String.Empty) Then
             If (FixKomokuKbn) Then
                 ReleaseFixKomoku()
             End If
 
             kingakuTargetCnt.SetError()
-            UIUtil.ShowMessage(UserContext, auxiErrMsgID, auxiMsgArg1, auxiMsgArg2)
+            UIUtil.ShowMessage(UserContext, errMsgID, msgArg1, msgArg2)
             kingakuTargetCnt.Focus()
             Return False
         End If
@@ -393,32 +393,32 @@ Partial Public Class frmZaiSwSuitochoInput
                 End If
             Else
                 'チェック区分取得
-                Dim auxiInvTokuInfoRow As ZaiInvoiceTokureiInfoData.M_ZaiInvoiceTokureiInfoRow = InvoiceTokureiInfoData.M_ZaiInvoiceTokureiInfo.FirstOrDefault(Function(o) o.Tokureibango Like txtKakuchoTekiyo.Text)
-                If (auxiInvTokuInfoRow IsNot Nothing) Then
-                    Dim auxiCheckKbn = auxiInvTokuInfoRow.CheckType
-                    Dim auxiZeroKbn As Boolean
-                    Select Case auxiCheckKbn
-                        ' Check type "1" makes auxiZeroKbn True when either input code is "1". A
+                Dim invTokuInfoRow As ZaiInvoiceTokureiInfoData.M_ZaiInvoiceTokureiInfoRow = InvoiceTokureiInfoData.M_ZaiInvoiceTokureiInfo.FirstOrDefault(Function(o) o.Tokureibango Like txtKakuchoTekiyo.Text)
+                If (invTokuInfoRow IsNot Nothing) Then
+                    Dim checkKbn = invTokuInfoRow.CheckType
+                    Dim zeroKbn As Boolean
+                    Select Case checkKbn
+                        ' Check type "1" makes zeroKbn True when either input code is "1". A
                         ' DBNull choboInputKbn counts as "0".
                         Case "1"
                             'ゼロチェック必要区分判定
 
-                            Dim auxiKariKashiKbn As Integer
+                            Dim kariKashiKbn As Integer
                             If ((Not uclAitekataInputKbn.DBValue.Equals("1")) AndAlso (Not If(choboInputKbn Is DBNull.Value, "0", choboInputKbn).Equals("1"))) Then
-                                auxiKariKashiKbn = 0
+                                kariKashiKbn = 0
                             Else
-                                auxiKariKashiKbn = 1
+                                kariKashiKbn = 1
                             End If
-                            auxiZeroKbn = (auxiKariKashiKbn <> 0)
+                            zeroKbn = (kariKashiKbn <> 0)
 
 
-                            ' When auxiZeroKbn is True, amount plus tax is compared with 30,000.
+                            ' When zeroKbn is True, amount plus tax is compared with 30,000.
                             ' For example, 28,000 + 2,800 = 30,800 asks for confirmation.
                             ' Otherwise, or when the Zero control code is on, the amount alone is
                             ' compared, so 28,000 passes.
-                            If ((CheckSeikyuKbnControlKbn(frmZaiFwShiwakeInputBase.SeikyuControlKbn.Zero) OrElse auxiZeroKbn = False) AndAlso
+                            If ((CheckSeikyuKbnControlKbn(frmZaiFwShiwakeInputBase.SeikyuControlKbn.Zero) OrElse zeroKbn = False) AndAlso
                                 kingakuTargetCnt.CalculateValue >= 30000) OrElse
-                                (auxiZeroKbn AndAlso kingakuTargetCnt.CalculateValue + txtShohizeigaku.CalculateValue >= 30000) Then
+                                (zeroKbn AndAlso kingakuTargetCnt.CalculateValue + txtShohizeigaku.CalculateValue >= 30000) Then
                                 '「このインボイス対応特例の取引または返還インボイスは、３万円以上です。」
                                 If (UIUtil.ShowMessage(UserContext, "Zai_Con_InvoiceTokurei3ManOver") <> DialogResult.No) Then
                                     kingakuTargetCnt.Focus()
@@ -464,22 +464,22 @@ Partial Public Class frmZaiSwSuitochoInput
         If (ZeiGakuShiwakeAutoKbn = True AndAlso CurrentInputAreaMode = InputAreaMode.Add) Then
 
             ' This is read before the split, from the values as entered.
-            Dim auxiKmkBunriKbn = ((choboInputKbn.Equals("2")) OrElse (uclAitekataInputKbn.DBValue.Equals("2")))
+            Dim kmkBunriKbn = ((choboInputKbn.Equals("2")) OrElse (uclAitekataInputKbn.DBValue.Equals("2")))
 
-            Dim auxiOut As Fw2.Data.ZaiFw2ZeigakuShiwakeBunriOutputData = CallZeigakuShiwakeBunri()
+            Dim bunriResult As Fw2.Data.ZaiFw2ZeigakuShiwakeBunriOutputData = CallZeigakuShiwakeBunri()
 
-            If auxiOut.BunriKbn Then
+            If bunriResult.BunriKbn Then
 
-                ShowInputAreaShiwakeDenpyo(auxiOut.CShiwakeDs.M_ZaiShiwakeDenpyo(0))
+                ShowInputAreaShiwakeDenpyo(bunriResult.CShiwakeDs.M_ZaiShiwakeDenpyo(0))
                 CalcShohizeigaku(True)
 
             End If
 
-            Dim auxiIsInvoiceOn = CheckSeikyuKbnControlKbn(frmZaiFwShiwakeInputBase.SeikyuControlKbn.Zero)
+            Dim isInvoiceOn = CheckSeikyuKbnControlKbn(frmZaiFwShiwakeInputBase.SeikyuControlKbn.Zero)
 
             ' If tax-entry omission is on or the invoice Zero control is on, this branch is
             ' skipped.
-            If (BasicInfoData.M_ZaiBasicInfo(0).ZeinukiOmitZeiShiwakeKbn = False) AndAlso (auxiIsInvoiceOn = False) Then
+            If (BasicInfoData.M_ZaiBasicInfo(0).ZeinukiOmitZeiShiwakeKbn = False) AndAlso (isInvoiceOn = False) Then
                 AddInputDenpyo()
                 ' The scroll bar maximum is the last index after the add.
                 vsbDenpyoIchiran.Maximum = ShiwakeDataView.Count - 1
@@ -487,30 +487,30 @@ Partial Public Class frmZaiSwSuitochoInput
 
                 ' Reads row 0, so ShiwakeJishoMeisai must already hold a row. The new row copies
                 ' its NJishoID.
-                If (auxiOut.BunriKbn AndAlso ShiwakeJishoMeisai IsNot Nothing) Then
-                    Dim auxiNewRow = ShiwakeJishoMeisai.V_ZaiShiwakeJishoMeisai.NewV_ZaiShiwakeJishoMeisaiRow()
-                    auxiNewRow.NJimushoID = UserContext.JimushoID
-                    auxiNewRow.NNaibuID = UserContext.Komonsaki.NaibuID
-                    auxiNewRow.NJishoID = ShiwakeJishoMeisai.V_ZaiShiwakeJishoMeisai(0).NJishoID
-                    ShiwakeJishoMeisai.V_ZaiShiwakeJishoMeisai.Rows.InsertAt(auxiNewRow, 0)
+                If (bunriResult.BunriKbn AndAlso ShiwakeJishoMeisai IsNot Nothing) Then
+                    Dim newRow = ShiwakeJishoMeisai.V_ZaiShiwakeJishoMeisai.NewV_ZaiShiwakeJishoMeisaiRow()
+                    newRow.NJimushoID = UserContext.JimushoID
+                    newRow.NNaibuID = UserContext.Komonsaki.NaibuID
+                    newRow.NJishoID = ShiwakeJishoMeisai.V_ZaiShiwakeJishoMeisai(0).NJishoID
+                    ShiwakeJishoMeisai.V_ZaiShiwakeJishoMeisai.Rows.InsertAt(newRow, 0)
                 End If
 
                 ScrollDenpyo(ShiwakeDataView.Count - 1)
 
-                If (auxiOut.BunriKbn) Then
+                If (bunriResult.BunriKbn) Then
 
                     ' The second half gets the current slip number, so both halves share it.
-                    auxiOut.CShiwakeDs.M_ZaiShiwakeDenpyo(1).NDenpyoNumber = txtDenpyoNumber.DBValue()
-                    ShowInputAreaShiwakeDenpyo(auxiOut.CShiwakeDs.M_ZaiShiwakeDenpyo(1))
+                    bunriResult.CShiwakeDs.M_ZaiShiwakeDenpyo(1).NDenpyoNumber = txtDenpyoNumber.DBValue()
+                    ShowInputAreaShiwakeDenpyo(bunriResult.CShiwakeDs.M_ZaiShiwakeDenpyo(1))
                     SelectKingakuControl()
                 Else
 
                     SelectFirstInputControl()
 
                 End If
-            ElseIf ((auxiKmkBunriKbn) AndAlso (Not auxiIsInvoiceOn)) Then
-                If (KazeiKbnKamotsuList.Contains(auxiOut.CShiwakeDs.M_ZaiShiwakeDenpyo(0).KariKazeiKbn) OrElse
-                    KazeiKbnKamotsuList.Contains(auxiOut.CShiwakeDs.M_ZaiShiwakeDenpyo(0).KashiKazeiKbn)) Then
+            ElseIf ((kmkBunriKbn) AndAlso (Not isInvoiceOn)) Then
+                If (KazeiKbnKamotsuList.Contains(bunriResult.CShiwakeDs.M_ZaiShiwakeDenpyo(0).KariKazeiKbn) OrElse
+                    KazeiKbnKamotsuList.Contains(bunriResult.CShiwakeDs.M_ZaiShiwakeDenpyo(0).KashiKazeiKbn)) Then
                     If (txtShukkingaku.DBValue Is DBNull.Value) Then
                         txtNyukingaku.Focus()
                     Else
@@ -534,12 +534,12 @@ Partial Public Class frmZaiSwSuitochoInput
             KingakuAreaControl(False)
         Else
             ' Keeps the position from before the add, so the view stays at the same entry.
-            Dim auxiCurrentDataNo = CurrentDenpyoIndex
+            Dim currentDataNo = CurrentDenpyoIndex
 
             AddInputDenpyo()
             vsbDenpyoIchiran.Maximum = ShiwakeDataView.Count - 1
             isAddAffirmation = True
-            ScrollDenpyo(auxiCurrentDataNo)
+            ScrollDenpyo(currentDataNo)
             SelectFirstInputControl()
 
         End If
@@ -568,9 +568,9 @@ Partial Public Class frmZaiSwSuitochoInput
         Dim updateTargetSerial As Integer = 0
 
         '選択中伝票の変更をチェック
-        Dim auxiModifiedState As ModifiedStateType = IsInputAreaModifiedState()
+        Dim modifiedState As ModifiedStateType = IsInputAreaModifiedState()
 
-        Select Case (auxiModifiedState)
+        Select Case (modifiedState)
 
             Case ModifiedStateType.Modified, ModifiedStateType.ModifiedFunsenOnly
                 If (CurrentInputAreaMode = InputAreaMode.Edit) Then
@@ -579,13 +579,13 @@ Partial Public Class frmZaiSwSuitochoInput
                         updateTargetSerial = CurrentShiwakeDenpyo.SerialNumber
                     End If
 
-                    Dim auxiIsFusenOnly As Boolean
-                    If (auxiModifiedState = ModifiedStateType.ModifiedFunsenOnly) Then
-                        auxiIsFusenOnly = True
+                    Dim isFusenOnly As Boolean
+                    If (modifiedState = ModifiedStateType.ModifiedFunsenOnly) Then
+                        isFusenOnly = True
                     Else
-                        auxiIsFusenOnly = False
+                        isFusenOnly = False
                     End If
-                    UpdateInputDenpyo(auxiIsFusenOnly)
+                    UpdateInputDenpyo(isFusenOnly)
                 End If
 
         End Select
