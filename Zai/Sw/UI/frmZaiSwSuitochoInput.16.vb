@@ -329,8 +329,8 @@ Partial Public Class frmZaiSwSuitochoInput
             End If
 
             ' --- 消費税管理機能使用時 ---
-            Dim aitekamokuKasho As Date?
-            If Me.IsUseShohizei(aitekamokuKasho) Then
+            Dim targetDate As Date?
+            If Me.IsUseShohizei(targetDate) Then
 
                 .NAiteInputKbn = Me.uclAitekataInputKbn.DBValue
                 .NAiteInputKbnName = Me.uclAitekataInputKbn.GetInputKbnName()
