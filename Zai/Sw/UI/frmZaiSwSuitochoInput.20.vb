@@ -138,8 +138,8 @@ Partial Public Class frmZaiSwSuitochoInput
         Else
             '読み取り専用画面にて背景色の復元用に
             If Me.IsAddedBunsan Then
-                Dim sogh As New ServiceGateway.ZaiSwSuitochoLogicGW
-                sogh.FixedTempData(Me.UserContext)
+                Dim suitochoLogicGW As New ServiceGateway.ZaiSwSuitochoLogicGW
+                suitochoLogicGW.FixedTempData(Me.UserContext)
             End If
         End If
 
@@ -173,19 +173,19 @@ Partial Public Class frmZaiSwSuitochoInput
         End If
 
         '帳簿データを作成する
-        Dim sogh As New ServiceGateway.ZaiSwSuitochoLogicGW
+        Dim suitochoLogicGW As New ServiceGateway.ZaiSwSuitochoLogicGW
 
         ' The old cash-book set is disposed before it is replaced.
         If Not IsNothing(ShiwakeInterfaceData.ChoboInfoDs) Then
             ShiwakeInterfaceData.ChoboInfoDs.Dispose()
         End If
 
-        ShiwakeInterfaceData.ChoboInfoDs = sogh.ConvertTannitsuToSuitocho( UserContext, _
+        ShiwakeInterfaceData.ChoboInfoDs = suitochoLogicGW.ConvertTannitsuToSuitocho( UserContext, _
                     Me.ChoboKamokuNaibuId, Me.ChoboKamokuKariKashiKbn, Me.ChoboHojoNaibuId, Me.ChoboBumonNaibuId, _
                     BasicInfoData.M_ZaiBasicInfo(0).DelDenpyoDispKbn, BasicInfoData.M_ZaiBasicInfo(0).SuitouchoIchiranDispKbn, _
                     BasicInfoData.M_ZaiBasicInfo(0).ShiwakeSortNumber, _
                     ShiwakeInterfaceData.TannitsuInfoDs)
-        sogh = Nothing
+        suitochoLogicGW = Nothing
 
         ' The carried-forward balance row goes on top of the rebuilt cash-book data, so it must
         ' follow the conversion.
