@@ -547,13 +547,13 @@ Partial Public Class frmZaiSwSuitochoInput
                             '帳簿を入れ替える
                             If ChoboKamokuNaibuId <> ZaiFwConst.NAIBUID_NULL Then
                                 '単一＝＞帳簿の変換処理を呼び出して帳簿を入れ替える
-                                Dim svcZaiKb As New ZaiSwSuitochoLogicGW
+                                Dim suitochoLogicGW As New ZaiSwSuitochoLogicGW
                                 ' The old book dataset is disposed before it is replaced with the
                                 ' result of the conversion.
                                 If (ShiwakeInterfaceData.ChoboInfoDs IsNot Nothing) Then
                                     ShiwakeInterfaceData.ChoboInfoDs.Dispose()
                                 End If
-                                ShiwakeInterfaceData.ChoboInfoDs = svcZaiKb.ConvertTannitsuToSuitocho(Me.UserContext, _
+                                ShiwakeInterfaceData.ChoboInfoDs = suitochoLogicGW.ConvertTannitsuToSuitocho(Me.UserContext, _
                                                                                                       ChoboKamokuNaibuId, _
                                                                                                       ChoboKamokuKariKashiKbn, _
                                                                                                       ChoboHojoNaibuId, _
@@ -562,7 +562,7 @@ Partial Public Class frmZaiSwSuitochoInput
                                                                                                       BasicInfoData.M_ZaiBasicInfo(0).SuitouchoIchiranDispKbn, _
                                                                                                       BasicInfoData.M_ZaiBasicInfo(0).ShiwakeSortNumber, _
                                                                                                       ShiwakeInterfaceData.TannitsuInfoDs)
-                                svcZaiKb = Nothing
+                                suitochoLogicGW = Nothing
 
                             End If
                         End If
