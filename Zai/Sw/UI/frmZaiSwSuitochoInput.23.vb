@@ -391,9 +391,9 @@ Partial Public Class frmZaiSwSuitochoInput
 
                 ' When the tax category is in KazeiKbnKamotsuList or equals 99, the tax amount
                 ' is read-only and the tax-excluded amount is hidden, whatever the input kind.
-                Dim sutateFlg = KazeiKbnKamotsuList.Contains(NullReplace.NInt(uclAitekataKazeiKbn.DBValue))
+                Dim isAitekataKamotsu = KazeiKbnKamotsuList.Contains(NullReplace.NInt(uclAitekataKazeiKbn.DBValue))
 
-                If sutateFlg OrElse uclAitekataKazeiKbn.DBValue.Equals(99D) Then
+                If isAitekataKamotsu OrElse uclAitekataKazeiKbn.DBValue.Equals(99D) Then
                     txtShohizeigaku.ViewOnly = True
                     txtShohizeigaku.TabStop = False
                     txtShohizeigaku.DisplayFormat.Zero = ""
