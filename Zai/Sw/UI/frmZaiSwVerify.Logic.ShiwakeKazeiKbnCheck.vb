@@ -91,8 +91,8 @@ Partial Public Class frmZaiSwVerify
         UpdateSeikyuKbnData(If(Not row.IsDenpyoDateNull, row.DenpyoDate, TsukiToDate))
         ' If either side's tax category is in KazeiKbnKamotsuList, the override amount is
         ' always dropped and the logic works the tax out itself.
-        Dim stbarai As Boolean = KazeiKbnKamotsuList.Contains(row.KariKazeiKbn)
-        Dim ststarai As Boolean = KazeiKbnKamotsuList.Contains(row.KashiKazeiKbn)
+        Dim isKariKamotsu As Boolean = KazeiKbnKamotsuList.Contains(row.KariKazeiKbn)
+        Dim isKashiKamotsu As Boolean = KazeiKbnKamotsuList.Contains(row.KashiKazeiKbn)
         Dim ruleData As Zai.Fw.Data.ZaiFwSeikyuKbnData = SeikyuKbnData.FirstOrDefault(Function(x) x.SeikyuKbn = "60")
         Dim ruleData2 As Zai.Fw.Data.ZaiFwSeikyuKbnData = SeikyuKbnData.FirstOrDefault(Function(x) x.SeikyuKbn = "014")      'V1.10 請求区分追加
         Dim seikyukbnerr As Boolean = False
@@ -103,7 +103,7 @@ Partial Public Class frmZaiSwVerify
         ElseIf ruleData2 IsNot Nothing AndAlso ruleData2.ControlKbn = "2" Then                                                  'V1.10 請求区分追加
             seikyukbnerr = True                                                                                                 'V1.10 請求区分追加
         End If                                                                                                                  'V1.10 請求区分追加
-        If Not stbarai AndAlso Not ststarai Then
+        If Not isKariKamotsu AndAlso Not isKashiKamotsu Then
             ' The typed amount is passed when the row is flagged as overridden. It is also
             ' passed when tax is omitted on the entry and either side's input kind is "1",
             ' unless the check above applies.
