@@ -209,8 +209,8 @@ Partial Public Class frmZaiSwZaimu2Input
             ' nothing is written here.
             If Me.IsAddedBunsan Then
                 '分算タグ設定変更への対応
-                Dim TeishoLogic As New Jalnorex.Ixvorio.Zai.Sw.UI.ServiceGateway.ZaiSwSuitochoLogicGW
-                TeishoLogic.FixedTempData(Me.UserContext)
+                Dim suitochoLogicGW As New Jalnorex.Ixvorio.Zai.Sw.UI.ServiceGateway.ZaiSwSuitochoLogicGW
+                suitochoLogicGW.FixedTempData(Me.UserContext)
             End If
 
         End If
