@@ -86,12 +86,12 @@ Partial Public Class frmZaiSwZaimu2InputBase
             ' This must be read before the next line overwrites KamokuNaibuID. Otherwise every
             ' call would look like "same account" and the sub-account would never be refreshed
             ' after an account change.
-            Dim yoyakuRenewalFlg As Boolean = (Not uclKashiHojoCode.KamokuNaibuID = rowKamoku.KamokuNaibuID)
+            Dim changeFlg As Boolean = (Not uclKashiHojoCode.KamokuNaibuID = rowKamoku.KamokuNaibuID)
             Me.uclKashiHojoCode.KamokuNaibuID = NInt(Me.uclKashiKamokuCode.GetNaibuIDDBValue())
             Me.uclKashiHojoCode.KamokuName = rowKamoku.HyojiName
 
             '科目が変更された場合
-            If yoyakuRenewalFlg Then
+            If changeFlg Then
                 ' This passes False, False, so an account change refreshes the sub-account name
                 ' and label colour. It neither resets consumption tax nor appends the sub-account
                 ' name to the description.
