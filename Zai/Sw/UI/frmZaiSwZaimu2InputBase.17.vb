@@ -516,15 +516,15 @@ Partial Public Class frmZaiSwZaimu2InputBase
         Dim result As Boolean = True
         Dim copyBefore As Object = uclKariHojoCode.DBValue
         Dim selectRow As CZaiTannitsuInfoData.C_ZaiTannitsuInfoRow = PreShiwakeDenpyo
-        Dim valkamokukRow As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow = Nothing
+        Dim kamokuRow As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow = Nothing
 
         If selectRow IsNot Nothing Then
-            valkamokukRow = KamokuGuide.GetSelectRow(selectRow.KariKamokuNaibuID)
+            kamokuRow = KamokuGuide.GetSelectRow(selectRow.KariKamokuNaibuID)
         End If
 
         ' The code is copied only when the previous slip's debit account uses hojo. Otherwise
         ' the ID is set to 0, including when there is no previous slip.
-        If valkamokukRow IsNot Nothing AndAlso valkamokukRow.HojoShiyoKbn Then
+        If kamokuRow IsNot Nothing AndAlso kamokuRow.HojoShiyoKbn Then
             uclKariHojoCode.DBValue = selectRow.NKariHojoCode
         Else
             uclKariHojoCode.SetNaibuIDDBValue(0)
@@ -560,14 +560,14 @@ Partial Public Class frmZaiSwZaimu2InputBase
         Dim result As Boolean = True
         Dim copyBefore As Object = uclKashiHojoCode.DBValue
         Dim selectRow As CZaiTannitsuInfoData.C_ZaiTannitsuInfoRow = PreShiwakeDenpyo
-        Dim valkamokukRow As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow = Nothing
+        Dim kamokuRow As ZaiKanjoKamokuData.M_ZaiKanjoKamokuRow = Nothing
 
         If selectRow IsNot Nothing Then
-            valkamokukRow = KamokuGuide.GetSelectRow(selectRow.KashiKamokuNaibuID)
+            kamokuRow = KamokuGuide.GetSelectRow(selectRow.KashiKamokuNaibuID)
         End If
 
         ' Same rule as the debit copy, using the previous slip's credit account.
-        If valkamokukRow IsNot Nothing AndAlso valkamokukRow.HojoShiyoKbn Then
+        If kamokuRow IsNot Nothing AndAlso kamokuRow.HojoShiyoKbn Then
             uclKashiHojoCode.DBValue = selectRow.NKashiHojoCode
         Else
             uclKashiHojoCode.SetNaibuIDDBValue(0)
