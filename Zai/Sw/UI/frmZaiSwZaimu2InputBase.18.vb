@@ -22,19 +22,19 @@ Partial Public Class frmZaiSwZaimu2InputBase
     ''' <summary>金額エリアの各コントロールの設定を行います</summary>
     Protected Sub KingakuAreaControl(Optional ByVal isCalc As Boolean = True)
 
-        Dim chkVail As Date? = Nothing
+        Dim targetDate As Date? = Nothing
 
-        Dim sikuninKbn As Zai.Fw.Data.ZaiFwSeikyuKbnData = GetSeikyuKbnData(uclKariSeikyuKbn.DBValue.ToString) '借方請求区分
-        Dim skshikuninKbn As Zai.Fw.Data.ZaiFwSeikyuKbnData = GetSeikyuKbnData(uclKashiSeikyuKbn.DBValue.ToString)    '貸方請求区分
+        Dim kariSeikyuKbn As Zai.Fw.Data.ZaiFwSeikyuKbnData = GetSeikyuKbnData(uclKariSeikyuKbn.DBValue.ToString) '借方請求区分
+        Dim kashiSeikyuKbn As Zai.Fw.Data.ZaiFwSeikyuKbnData = GetSeikyuKbnData(uclKashiSeikyuKbn.DBValue.ToString)    '貸方請求区分
 
         Dim isKaribaraiShohizeiControle As Boolean = False              '借方・貸方いずれかの請求区分の制御区分が"1"の場合True
-        If (sikuninKbn IsNot Nothing AndAlso sikuninKbn.ControlKbn = "1") _
-            OrElse (skshikuninKbn IsNot Nothing AndAlso skshikuninKbn.ControlKbn = "1") Then
+        If (kariSeikyuKbn IsNot Nothing AndAlso kariSeikyuKbn.ControlKbn = "1") _
+            OrElse (kashiSeikyuKbn IsNot Nothing AndAlso kashiSeikyuKbn.ControlKbn = "1") Then
             isKaribaraiShohizeiControle = True
         End If
         Dim isKaribaraiKazeiKbnControle As Boolean = False    '借方・貸方いずれかの請求区分の制御区分が"2"の場合True
-        If (sikuninKbn IsNot Nothing AndAlso sikuninKbn.ControlKbn = "2") _
-            OrElse (skshikuninKbn IsNot Nothing AndAlso skshikuninKbn.ControlKbn = "2") Then
+        If (kariSeikyuKbn IsNot Nothing AndAlso kariSeikyuKbn.ControlKbn = "2") _
+            OrElse (kashiSeikyuKbn IsNot Nothing AndAlso kashiSeikyuKbn.ControlKbn = "2") Then
             isKaribaraiKazeiKbnControle = True
         End If
         Dim isKariKashiBothGenzei As Boolean = False    '借方・貸方いずれかの入力区分が"2"の場合True
@@ -49,14 +49,14 @@ Partial Public Class frmZaiSwZaimu2InputBase
             End If
         End If
 
-        If IsUseShohizei(chkVail) Then
+        If IsUseShohizei(targetDate) Then
             If isKariKashiBothGenzei OrElse isKariKashiOneIsGenzei OrElse isKaribaraiKazeiKbnControle Then
-                Dim isKariRishuKb As Boolean = KazeiKbnKamotsuList.Contains(NullReplace.NInt(uclKariKazeiKbn.DBValue)) '借方課税区分が対象の場合True
-                Dim isKashiRishuKb As Boolean = KazeiKbnKamotsuList.Contains(NullReplace.NInt(uclKashiKazeiKbn.DBValue)) '貸方課税区分が対象の場合True
+                Dim isKariKamotsu As Boolean = KazeiKbnKamotsuList.Contains(NullReplace.NInt(uclKariKazeiKbn.DBValue)) '借方課税区分が対象の場合True
+                Dim isKashiKamotsu As Boolean = KazeiKbnKamotsuList.Contains(NullReplace.NInt(uclKashiKazeiKbn.DBValue)) '貸方課税区分が対象の場合True
                 ' Kamotsu-list or 99 categories on either side lock the tax field before any other
                 ' branch is checked, so they win even when a billing category has control code
                 ' "2".
-                If (isKariRishuKb OrElse isKashiRishuKb) OrElse _
+                If (isKariKamotsu OrElse isKashiKamotsu) OrElse _
                         ((uclKariKazeiKbn.DBValue).Equals(CType(99, Decimal)) OrElse (uclKashiKazeiKbn.DBValue).Equals(CType(99, Decimal))) Then
                     '消費税額入力項目を使用不可（ビュー、タブ制御）・内容クリア
                     txtShohizeigaku.ViewOnly = True
