@@ -120,15 +120,15 @@ Partial Public Class frmZaiSwZaimu2InputBase
 
     Private Sub uclKashiZeiritsuKbn_KeyExit(ByVal sender As System.Object, ByVal e As GrapeCity.Win.Input.KeyExitEventArgs) _
         Handles uclKashiZeiritsuKbn.KeyExit
-        Dim azcZaiTannitsuInfo As CZaiTannitsuInfoData.C_ZaiTannitsuInfoRow
+        Dim preDenpyo As CZaiTannitsuInfoData.C_ZaiTannitsuInfoRow
 
         Try
             If e.Key = GrapeCity.Win.Input.ExitKeys.Enter Then
                 '区分設定の両候補が空の場合、前伝票の値が残ったままになる為、クリアする
                 If uclKashiZeiritsuKbn.Text.Equals(String.Empty) Then
-                    azcZaiTannitsuInfo = Me.PreShiwakeDenpyo
-                    If azcZaiTannitsuInfo IsNot Nothing Then
-                        uclKashiZeiritsuKbn.DBValue = azcZaiTannitsuInfo.NKashiZeiritsuKbn
+                    preDenpyo = Me.PreShiwakeDenpyo
+                    If preDenpyo IsNot Nothing Then
+                        uclKashiZeiritsuKbn.DBValue = preDenpyo.NKashiZeiritsuKbn
                         CalcShohizeigaku(False)
                     End If
                 End If
@@ -302,16 +302,16 @@ Partial Public Class frmZaiSwZaimu2InputBase
 
     Private Sub uclKashiKazeiKbn_KeyExit(ByVal sender As System.Object, ByVal e As GrapeCity.Win.Input.KeyExitEventArgs) _
         Handles uclKashiKazeiKbn.KeyExit
-        Dim azcZaiTannitsuInfo As CZaiTannitsuInfoData.C_ZaiTannitsuInfoRow
+        Dim preDenpyo As CZaiTannitsuInfoData.C_ZaiTannitsuInfoRow
         Dim outData As ZaiFw2KazeiKbnbetsuShohizeiKbnDefaultSetteiOutputData
 
         Try
             If e.Key = GrapeCity.Win.Input.ExitKeys.Enter Then
                 '区分設定の両候補が空の場合、前伝票の値が残ったままになる為、クリアする
                 If uclKashiKazeiKbn.DBValue Is DBNull.Value Then
-                    azcZaiTannitsuInfo = Me.PreShiwakeDenpyo
-                    If azcZaiTannitsuInfo IsNot Nothing Then
-                        uclKashiKazeiKbn.DBValue = azcZaiTannitsuInfo.NKashiKazeiKbn
+                    preDenpyo = Me.PreShiwakeDenpyo
+                    If preDenpyo IsNot Nothing Then
+                        uclKashiKazeiKbn.DBValue = preDenpyo.NKashiKazeiKbn
                         '貸方特定課税仕入れを摘要に追加。
                         AddTokuteiKazeiShiireToTokiyo(uclTekiyo, NullReplace.NInt(uclKashiKazeiKbn.DBValue), NullReplace.NInt(uclKariKazeiKbn.DBValue))
 
@@ -443,17 +443,17 @@ Partial Public Class frmZaiSwZaimu2InputBase
 
     Private Sub uclKashiSeikyuKbn_KeyExit(ByVal sender As System.Object, ByVal e As GrapeCity.Win.Input.KeyExitEventArgs) _
         Handles uclKashiSeikyuKbn.KeyExit
-        Dim azcZaiTannitsuInfo As CZaiTannitsuInfoData.C_ZaiTannitsuInfoRow
+        Dim preDenpyo As CZaiTannitsuInfoData.C_ZaiTannitsuInfoRow
 
         Try
             If e.Key = GrapeCity.Win.Input.ExitKeys.Enter Then
                 '区分設定の両候補が空の場合、前伝票の値が残ったままになる為、クリアする
                 If uclKashiSeikyuKbn.Text.Equals(String.Empty) Then
-                    azcZaiTannitsuInfo = Me.PreShiwakeDenpyo
-                    If azcZaiTannitsuInfo IsNot Nothing Then
+                    preDenpyo = Me.PreShiwakeDenpyo
+                    If preDenpyo IsNot Nothing Then
                         ' The restored billing class needs its background color and the amount
                         ' area refreshed right away. Leave repeats the amount refresh.
-                        uclKashiSeikyuKbn.DBValue = azcZaiTannitsuInfo.NKashiSeikyuKbn
+                        uclKashiSeikyuKbn.DBValue = preDenpyo.NKashiSeikyuKbn
                         SetSeikyuKbnBackColor(uclKashiSeikyuKbn, "")
                         KingakuAreaControl(True)
                     End If
