@@ -29,7 +29,7 @@ namespace Jalnorex.Ixvorio.Zai.Sh.Report
 			// The shared result object is reused. It has its category and current period index
 			// overwritten before each page is added.
 			customInfo = (ZaiShKeisanOutputResultData)this.OutputInfo.Customize;
-			customInfo.ShohizeiUchiwakeID = ZaiShConst.ShohizeiUchiwakeID.Henkan;
+			customInfo.ShohizeiUchiwakeID = ZaiShConst.ShohizeiUchiwakeID.HenkantoTaika;
 			int first = 0;
 			// If the category has no periods, last is -1 and the loop adds nothing.
 			int last = customInfo.KeisanOutputMeisaiDs[(int)customInfo.ShohizeiUchiwakeID].Count - 1;

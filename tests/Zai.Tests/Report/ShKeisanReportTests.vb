@@ -77,4 +77,34 @@ Public Class ShKeisanReportTests
         Assert.Matches(New Regex(" TotalKingakuGokei: 330,000\r?$", RegexOptions.Multiline), text)
     End Sub
 
+    ''' <summary>The taxable-goods sheet (flag 3) and the sales-returns sheet (flag 4), which the screen prints when the
+    ''' calculation gave their categories rows: each prints its category's period.</summary>
+    <Theory>
+    <InlineData("ZaiShKeisanKazeiKamotsuOutputEditControl", ZaiShConst.ShohizeiUchiwakeID.KazeiKamotsu)>
+    <InlineData("ZaiShKeisanHenkanTaikaOutputEditControl", ZaiShConst.ShohizeiUchiwakeID.HenkantoTaika)>
+    Public Sub KamotsuAndHenkanPrintTheirCategorysPeriod(className As String, id As ZaiShConst.ShohizeiUchiwakeID)
+        Dim context = Program.CreateMenu().UserContext
+        Dim headers(15) As List(Of CZaiKeisanOutputHeaderData)
+        Dim meisais(15) As List(Of CZaiKeisanOutputMeisaiData)
+        Dim gokeis(15) As List(Of CZaiKeisanOutputGokeiData)
+        For i As Integer = 0 To 15
+            headers(i) = New List(Of CZaiKeisanOutputHeaderData)({New CZaiKeisanOutputHeaderData()})
+            meisais(i) = New List(Of CZaiKeisanOutputMeisaiData)({New CZaiKeisanOutputMeisaiData()})
+            gokeis(i) = New List(Of CZaiKeisanOutputGokeiData)({New CZaiKeisanOutputGokeiData()})
+        Next
+        Dim m = meisais(id)(0).C_ZaiKeisanOutputMeisai.NewC_ZaiKeisanOutputMeisaiRow()
+        m.KamokuCode = "521"
+        m.HyojiName = "輸入仕入"
+        m.ZeinukiTorihikiKingaku = 200000D
+        meisais(id)(0).C_ZaiKeisanOutputMeisai.AddC_ZaiKeisanOutputMeisaiRow(m)
+        Dim result As New ZaiShKeisanOutputResultData()
+        result.KeisanOutputHeaderDs = headers
+        result.KeisanOutputMeisaiDs = meisais
+        result.KeisanOutputGokeiDs = gokeis
+
+        Dim text As String = ReportPdfText.Print(context, className, result)
+        Assert.Matches(New Regex("=== Page 1 / 1 ", RegexOptions.Multiline), text)
+        Assert.Matches(New Regex(" HyojiName: 輸入仕入\r?$", RegexOptions.Multiline), text)
+    End Sub
+
 End Class
