@@ -232,16 +232,10 @@ Public Class ZaiPjHaifusakiOutputEdit
             '配賦先部門コードはあるか
             If (afterDataRowArray(0).PjCode = String.Empty) Then
 
-                ' Skip this only for the first group header after a page footer, so the detail
-                ' visibility left from the previous page is kept.
-                If Not isNextPage Then
-
-                    ' A single row with no project code has nothing to list. The detail is hidden
-                    ' and the header's own line closes the group.
-                    Detail.Visible = False
-                    Me.Line5.Visible = True
-
-                End If
+                ' A single row with no project code has nothing to list. The detail is hidden
+                ' and the header's own line closes the group, also for the first group after a page break.
+                Detail.Visible = False
+                Me.Line5.Visible = True
 
             Else
 
@@ -260,7 +254,7 @@ Public Class ZaiPjHaifusakiOutputEdit
 
         End If
 
-        ' Clear the flag so only the first header after a page break is treated differently.
+        ' Clear the flag the page footer set.
         isNextPage = False
 
     End Sub
