@@ -473,11 +473,13 @@ Partial Public Class frmZaiSpShiwakeDataImport
 
                 Catch ex As Exception
                     Logger.Instance.WriteLine(LogLevel.Error, CStr(String.Format("Index={0}:{1}", totalDataCount, ex.ToString())))
+                    Throw
                 End Try
             Next totalDataCount
 
         Catch ex As Exception
             Logger.Instance.WriteLine(LogLevel.Error, ex.ToString())
+            Throw
         End Try
     End Sub
 
