@@ -239,6 +239,8 @@ Public Class frmZaiMsTekiyoGenponInput
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("画面クローズ時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            '閉じる場合は排他処理解放
+            If Not e.Cancel Then ReleaseExclusion()
         End Try
     End Sub
 #End Region
