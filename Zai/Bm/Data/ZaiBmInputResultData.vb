@@ -76,12 +76,10 @@ Public Class ZaiBmInputResultData
 	''' </summary>
 	Public Property BumonKamokuZandaka As ZaiBumonHojoKamokuZandakaData
 		Get
-			' BumonKamokuZandaka and BumonHojoKamokuZandaka read and write this same field. A
-			' value set through either property is returned by both.
-			Return m_ZaiBumonHojoKamokuZandakaData
+			Return m_ZaiBumonKamokuZandakaData
 		End Get
 		Set(ByVal value As ZaiBumonHojoKamokuZandakaData)
-			m_ZaiBumonHojoKamokuZandakaData = value
+			m_ZaiBumonKamokuZandakaData = value
 		End Set
 	End Property
 
@@ -114,8 +112,6 @@ Public Class ZaiBmInputResultData
        ''' </summary>
        Public Property BumonHojoKamokuZandaka() As ZaiBumonHojoKamokuZandakaData
            Get
-               ' Shares m_ZaiBumonHojoKamokuZandakaData with BumonKamokuZandaka, so setting this
-               ' replaces that value too.
                Return m_ZaiBumonHojoKamokuZandakaData
            End Get
            Set(ByVal value As ZaiBumonHojoKamokuZandakaData)
@@ -165,8 +161,6 @@ Public Class ZaiBmInputResultData
            If Not m_ZaiBumonKamokuNenIkkatsuData Is Nothing Then
                m_ZaiBumonKamokuNenIkkatsuData.Dispose()
            End If
-           ' Runs once even when the data set was assigned through BumonKamokuZandaka, because
-           ' both properties use this field.
            If Not m_ZaiBumonHojoKamokuZandakaData Is Nothing Then
                m_ZaiBumonHojoKamokuZandakaData.Dispose()
            End If
