@@ -604,8 +604,8 @@ Public Class CZaiKakuchoHojoKamokuOutputData
             ByVal ChidaiYachinBukkenAddress As String, _
             ByVal ChidaiYachinKashinushiName As String, _
             ByVal ChidaiYachinKashinushiAddress As String, _
-            ByVal ChidaiYachinFromTaishoKikan As Integer, _
-            ByVal ChidaiYachinToTaishoKikan As Integer, _
+            ByVal ChidaiYachinFromTaishoKikan As Date, _
+            ByVal ChidaiYachinToTaishoKikan As Date, _
             ByVal ChidaiYachinTekiyo As String) _
             As C_ZaiKakuchoHojoKamokuOutputRow
 
