@@ -112,9 +112,8 @@ Public Class ZaiMsKakuchoHojoXlsOutputCreateLogic
             End If
 
             ' Accounts without sub-accounts give one account-level row. HojoNaibuID and
-            ' HojoCode are null, and HojoName carries the account name. The row is added only
-            ' when the account has an extension record, and only the deposit fields come from
-            ' it.
+            ' HojoCode are null, and HojoName carries the account name. The row is added with or
+            ' without an extension record, and only the deposit fields come from it.
             If kanjoKamokuMsData.HojoShiyoKbn = False Then
                 outputRow = outputDs.C_ZaiKakuchoHojoKamokuOutput.NewC_ZaiKakuchoHojoKamokuOutputRow
                 outputRow.ChohyoKbn = inputData.ChohyoKbn
@@ -139,8 +138,8 @@ Public Class ZaiMsKakuchoHojoXlsOutputCreateLogic
                     outputRow.NYochokinKind = kakuchoKanjoKus.NYochokinKind
                     outputRow.NYochokinKozaCode = kakuchoKanjoKus.NYochokinKozaCode
                     outputRow.NYochokinTekiyo = kakuchoKanjoKus.NYochokinTekiyo
-                    outputDs.C_ZaiKakuchoHojoKamokuOutput.AddC_ZaiKakuchoHojoKamokuOutputRow(outputRow)
                 End If
+                outputDs.C_ZaiKakuchoHojoKamokuOutput.AddC_ZaiKakuchoHojoKamokuOutputRow(outputRow)
 
             Else
                 'フィルタ文字列作成
