@@ -213,6 +213,8 @@ Public Class ZaiKsKinyuKakudukeOutputCreateLogic
         kakudukeRow.JikoShihon = GetGokeiKamokuZandakaKingaku(userContext, yosoData, gokeiZandakaDataToki, "JunShisan", False, "", ZandakaTargetFieldTo)
         '総資本に、純資産 + 負債を入力する
         kakudukeRow.SoShihon = kakudukeRow.JikoShihon + GetGokeiKamokuZandakaKingaku(userContext, yosoData, gokeiZandakaDataToki, "Fusai", False, "", ZandakaTargetFieldTo)
+        '現預金に、現金預金を入力する
+        kakudukeRow.GenkinYokin = GetGokeiKamokuZandakaKingaku(userContext, yosoData, gokeiZandakaDataToki, "GenkinYokin", False, "", ZandakaTargetFieldTo)
 
         '月商に、（純売上 + 兼業売上高）/ 出力対象月数を入力する
         Dim tsukishou As Decimal = GetGokeiKamokuZandakaKingaku(userContext, yosoData, gokeiZandakaDataToki, "JunUriage", False, "", ZandakaTargetFieldTo) + GetGokeiKamokuZandakaKingaku(userContext, yosoData, gokeiZandakaDataToki, "KengyoUriagedaka", False, "", ZandakaTargetFieldTo)
@@ -289,6 +291,7 @@ Public Class ZaiKsKinyuKakudukeOutputCreateLogic
         ' SoShihon and KinyuYoryoku, and Kariire is reused by ShikinChotatsuYoryoku, so this
         ' conversion must stay after every derived field.
         kakudukeRow.SoShihon = Math.RoundDown(kakudukeRow.SoShihon / 1000, 0)                       '総資本
+        kakudukeRow.GenkinYokin = Math.RoundDown(kakudukeRow.GenkinYokin / 1000, 0)                 '現預金
         ' Gessho is rounded down twice: once when divided by the month count and again here.
         kakudukeRow.Gessho = Math.RoundDown(kakudukeRow.Gessho / 1000, 0)                           '月商
         kakudukeRow.EigyoRieki = Math.RoundDown(kakudukeRow.EigyoRieki / 1000, 0)                   '営業利益

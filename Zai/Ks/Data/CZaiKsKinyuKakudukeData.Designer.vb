@@ -307,6 +307,8 @@ Partial Public Class CZaiKsKinyuKakudukeData
         
         Private columnGenkashokyaku As Global.System.Data.DataColumn
         
+        Private columnGenkinYokin As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -487,6 +489,14 @@ Partial Public Class CZaiKsKinyuKakudukeData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property GenkinYokinColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGenkinYokin
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -584,6 +594,7 @@ Partial Public Class CZaiKsKinyuKakudukeData
             Me.columnZenkiUriagedaka = MyBase.Columns("ZenkiUriagedaka")
             Me.columnKariire = MyBase.Columns("Kariire")
             Me.columnGenkashokyaku = MyBase.Columns("Genkashokyaku")
+            Me.columnGenkinYokin = MyBase.Columns("GenkinYokin")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -625,6 +636,8 @@ Partial Public Class CZaiKsKinyuKakudukeData
             MyBase.Columns.Add(Me.columnKariire)
             Me.columnGenkashokyaku = New Global.System.Data.DataColumn("Genkashokyaku", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGenkashokyaku)
+            Me.columnGenkinYokin = New Global.System.Data.DataColumn("GenkinYokin", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGenkinYokin)
             Me.CaseSensitive = true
         End Sub
         
@@ -1203,6 +1216,19 @@ Partial Public Class CZaiKsKinyuKakudukeData
             End Get
             Set
                 Me(Me.tableC_ZaiKsKinyuKakuduke.GenkashokyakuColumn.ColumnName) = value
+            End Set
+        End Property
+        
+        Public Property GenkinYokin() As Decimal
+            Get
+                Try 
+                    Return Global.Jalnorex.Ixvorio.Framework.Library.NullReplace.NDec(Me(Me.tableC_ZaiKsKinyuKakuduke.GenkinYokinColumn.ColumnName))
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'C_ZaiKsKinyuKakuduke' にある列 'GenkinYokin' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableC_ZaiKsKinyuKakuduke.GenkinYokinColumn.ColumnName) = value
             End Set
         End Property
         

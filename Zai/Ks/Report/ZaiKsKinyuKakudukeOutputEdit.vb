@@ -58,7 +58,7 @@ Public Class ZaiKsKinyuKakudukeOutputEdit
             xls.Cell("H6").Value = row.SoShihon
 
             ' 現預金 
-            xls.Cell("E10").Value = row.JikoShihon
+            xls.Cell("E10").Value = row.GenkinYokin
 
             ' 月商（月） 
             xls.Cell("H10").Value = row.Gessho

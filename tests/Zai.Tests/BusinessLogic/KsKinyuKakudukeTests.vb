@@ -27,7 +27,7 @@ Namespace BusinessLogic
                     New Object() {"JunShisan", 30000000D}, New Object() {"Fusai", 70000000D},
                     New Object() {"JunUriage", 12000000D}, New Object() {"KengyoUriagedaka", 600000D},
                     New Object() {"KoteiFusai", 20000000D}, New Object() {"KoteiShisan", 45000000D},
-                    New Object() {"KeijoSoneki", 1234567D}}
+                    New Object() {"KeijoSoneki", 1234567D}, New Object() {"GenkinYokin", 8765432D}}
                 id += 1
                 Dim y = yoso.M_ZaiYosoShikibetsu.NewM_ZaiYosoShikibetsuRow()
                 y.JimushoID = "0001"
@@ -51,6 +51,7 @@ Namespace BusinessLogic
 
             Assert.Equal(30000D, result.JikoShihon)
             Assert.Equal(100000D, result.SoShihon)
+            Assert.Equal(8765D, result.GenkinYokin)
             ' 12,600,000 over 6 months.
             Assert.Equal(2100D, result.Gessho)
             ' 12,600,000 x 12 / 6 = 25,200,000.
