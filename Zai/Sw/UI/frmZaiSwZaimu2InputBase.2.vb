@@ -635,11 +635,11 @@ Partial Public Class frmZaiSwZaimu2InputBase
 
             ElseIf keyData = System.Windows.Forms.Keys.Tab Then
 
-                ' Tab moves focus before setting the flag, so the next control's GotFocus runs
-                ' without seeing isForwardTabMove.
-                Me.SelectNextControl(Me.chkNaibuTorihikiKbn, True, True, True, True)
-
+                ' The flag is set before moving, so the next control's GotFocus sees a forward
+                ' move by Tab.
                 isForwardTabMove = True
+
+                Me.SelectNextControl(Me.chkNaibuTorihikiKbn, True, True, True, True)
 
             ElseIf keyData = (System.Windows.Forms.Keys.Shift Or System.Windows.Forms.Keys.Tab) Then
 

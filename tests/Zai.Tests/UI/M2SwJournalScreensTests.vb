@@ -417,6 +417,31 @@ Public Class M2SwJournalScreensTests
         Assert.NotEqual(before, after)
     End Sub
 
+    ''' <summary>
+    ''' The journal's internal-transaction box (passed over on a forward move, as seeded) left by Tab: focus goes on to
+    ''' the debit account, and the box, clicked again, keeps it (the Tab's forward move is used up where it landed).
+    ''' </summary>
+    <Fact>
+    Public Sub TheInternalTransactionBoxKeepsTheFocusAfterTab()
+        Dim landed As Boolean, keeps As Boolean
+        Dim job As New BMenuJob(Function(f) False)
+        ClientSettings.Run(JournalStyle, Sub() job.Run("mnuSwShiwakeInput", Sub(journal)
+                                                                              ClickMay(journal)
+                                                                              Dim box As Control = Field(Of Control)(journal, "chkNaibuTorihikiKbn")
+                                                                              box.Focus()
+                                                                              Application.DoEvents()
+                                                                              box.PreProcessControlMessage(Message.Create(box.Handle, &H100, New IntPtr(Keys.Tab), IntPtr.Zero))
+                                                                              Application.DoEvents()
+                                                                              landed = Field(Of Control)(journal, "uclKariKamokuCode").ContainsFocus
+                                                                              box.Focus()
+                                                                              Application.DoEvents()
+                                                                              keeps = box.Focused
+                                                                          End Sub))
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+        Assert.True(landed)
+        Assert.True(keeps)
+    End Sub
+
     ''' <summary>機能選択: the function select opens with the client's settings (3 rows a voucher in the journal's list).</summary>
     <Fact>
     Public Sub TheFunctionSelectShowsTheClientsSettings()
