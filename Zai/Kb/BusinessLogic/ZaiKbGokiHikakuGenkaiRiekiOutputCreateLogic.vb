@@ -1276,13 +1276,13 @@ Public Class ZaiKbGokiHikakuGenkaiRiekiOutputCreateLogic
                 ' kikbn 1 (current period) goes to kingaku5 and kikbn 5 to kingaku1, the same
                 ' column order SetMeisaiData uses.
                 If kikbn = 1 Then   '当期
-                    If dataUmu(1) = 1 Then
+                    If dataUmu(5) = 1 Then
                         kingaku5(chohyoOrderExDataRow2(0).GyoRenban) = SetKamokuKingakuData(kamokuZandakaDataN, _
                                                         tsukisu, _
                                                         kikbn)
                     End If
                 ElseIf kikbn = 2 Then   '前期
-                    If dataUmu(2) = 1 Then
+                    If dataUmu(4) = 1 Then
                         kingaku4(chohyoOrderExDataRow2(0).GyoRenban) = SetKamokuKingakuData(kamokuZandakaDataN, _
                                                         tsukisu, _
                                                         kikbn)
@@ -1294,13 +1294,13 @@ Public Class ZaiKbGokiHikakuGenkaiRiekiOutputCreateLogic
                                                         kikbn)
                     End If
                 ElseIf kikbn = 4 Then   '3期前
-                    If dataUmu(4) = 1 Then
+                    If dataUmu(2) = 1 Then
                         kingaku2(chohyoOrderExDataRow2(0).GyoRenban) = SetKamokuKingakuData(kamokuZandakaDataN, _
                                                         tsukisu, _
                                                         kikbn)
                     End If
                 ElseIf kikbn = 5 Then   '4期前
-                    If dataUmu(5) = 1 Then
+                    If dataUmu(1) = 1 Then
                         kingaku1(chohyoOrderExDataRow2(0).GyoRenban) = SetKamokuKingakuData(kamokuZandakaDataN, _
                                                         tsukisu, _
                                                         kikbn)
