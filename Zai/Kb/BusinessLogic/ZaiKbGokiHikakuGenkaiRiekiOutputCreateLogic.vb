@@ -1458,13 +1458,13 @@ Public Class ZaiKbGokiHikakuGenkaiRiekiOutputCreateLogic
                     ' Every pass used the same gyoRenban, so its GyoRenban is the right index
                     ' for the kingaku arrays.
                     If kikbn = 1 Then   '当期
-                        If dataUmu(1) = 1 Then
+                        If dataUmu(5) = 1 Then
                             kingaku5(chohyoOrderExDataRow2(0).GyoRenban) = SetKamokuKingakuData(kamokuZandakaDataCC, _
                                                             tsukisu, _
                                                             kikbn)
                         End If
                     ElseIf kikbn = 2 Then   '前期
-                        If dataUmu(2) = 1 Then
+                        If dataUmu(4) = 1 Then
                             kingaku4(chohyoOrderExDataRow2(0).GyoRenban) = SetKamokuKingakuData(kamokuZandakaDataCC, _
                                                             tsukisu, _
                                                             kikbn)
@@ -1476,13 +1476,13 @@ Public Class ZaiKbGokiHikakuGenkaiRiekiOutputCreateLogic
                                                             kikbn)
                         End If
                     ElseIf kikbn = 4 Then   '3期前
-                        If dataUmu(4) = 1 Then
+                        If dataUmu(2) = 1 Then
                             kingaku2(chohyoOrderExDataRow2(0).GyoRenban) = SetKamokuKingakuData(kamokuZandakaDataCC, _
                                                             tsukisu, _
                                                             kikbn)
                         End If
                     ElseIf kikbn = 5 Then   '4期前
-                        If dataUmu(5) = 1 Then
+                        If dataUmu(1) = 1 Then
                             kingaku1(chohyoOrderExDataRow2(0).GyoRenban) = SetKamokuKingakuData(kamokuZandakaDataCC, _
                                                             tsukisu, _
                                                             kikbn)
