@@ -1364,9 +1364,9 @@ Public Class ZaiGtHokokushikiShisanhyoA4OutputCreateLogic
     Private Function SetShisanhyoGensonSonshitu(ByVal sourceRow As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow) As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
         Dim targetRow As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
 
-        ' targetRow is the same object as sourceRow, so the added amounts are written into the
-        ' passed row.
-        targetRow = sourceRow
+        ' The impairment is added into a copy, so the shared balance row is not changed and a
+        ' later page does not add it again.
+        targetRow = CopyKamokuZandakaData(New CZaiKamokuZandakaData().C_ZaiKamokuZandaka.NewC_ZaiKamokuZandakaRow(), sourceRow)
 
         If outputStyleRow.ShisanhyoGensonSonshituKbn Then
             For i As Integer = 0 To chohyoOrderExRowNN.Length - 1
