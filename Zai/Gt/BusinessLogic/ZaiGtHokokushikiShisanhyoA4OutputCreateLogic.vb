@@ -469,8 +469,10 @@ Public Class ZaiGtHokokushikiShisanhyoA4OutputCreateLogic
                         '複合科目データから対象の科目を探す
                         Dim kamokuZandakaDataRowF() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
                         ' Only the first matching compound row and the first dining row are
-                        ' tested.
-                        kamokuZandakaDataRowF = GetKamokuZandakaDataRow(kanjoKamokuFukugoKanjo, kamokuZandakaData)
+                        ' tested. Either account data may be missing, and then only the other is.
+                        If kanjoKamokuFukugoKanjo IsNot Nothing Then
+                            kamokuZandakaDataRowF = GetKamokuZandakaDataRow(kanjoKamokuFukugoKanjo, kamokuZandakaData)
+                        End If
 
                         '飲食／飲食費科目データから対象の科目を探す
                         Dim kamokuZandakaDataRowS() As CZaiKamokuZandakaData.C_ZaiKamokuZandakaRow
@@ -485,10 +487,10 @@ Public Class ZaiGtHokokushikiShisanhyoA4OutputCreateLogic
                         If ((kamokuZandakaDataRowF IsNot Nothing) AndAlso (0 < kamokuZandakaDataRowF.Length)) OrElse ((kamokuZandakaDataRowS IsNot Nothing) AndAlso (0 < kamokuZandakaDataRowS.Length)) Then
 
                             'データが存在する場合
-                            If (0 < kamokuZandakaDataRowF.Length) AndAlso (GetKingakuFromKamoku(tsukisu, Me.shisanhyoInputData.TsukisuTo, "Zandaka", kamokuZandakaDataRowF(0))) <> 0 Then
+                            If (kamokuZandakaDataRowF IsNot Nothing) AndAlso (0 < kamokuZandakaDataRowF.Length) AndAlso (GetKingakuFromKamoku(tsukisu, Me.shisanhyoInputData.TsukisuTo, "Zandaka", kamokuZandakaDataRowF(0))) <> 0 Then
                                 '複合科目の残高が0でない場合、エラーとする
                                 fukugoErrorKbn = 1
-                            ElseIf (kamokuZandakaDataRowS IsNot Nothing) AndAlso (GetKingakuFromKamoku(tsukisu, Me.shisanhyoInputData.TsukisuTo, "Zandaka", kamokuZandakaDataRowS(0))) <> 0 Then
+                            ElseIf (kamokuZandakaDataRowS IsNot Nothing) AndAlso (0 < kamokuZandakaDataRowS.Length) AndAlso (GetKingakuFromKamoku(tsukisu, Me.shisanhyoInputData.TsukisuTo, "Zandaka", kamokuZandakaDataRowS(0))) <> 0 Then
                                 '飲食／飲食費科目の残高が0でない場合、エラーとする
                                 fukugoErrorKbn = 1
                             Else
