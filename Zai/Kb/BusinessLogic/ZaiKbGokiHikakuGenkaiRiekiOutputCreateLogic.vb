@@ -1256,9 +1256,20 @@ Public Class ZaiKbGokiHikakuGenkaiRiekiOutputCreateLogic
         '該当データがなかった場合は最小コードの行を返す
         If tourokuCnt = 0 Then
             ' Reached only with at least one input row, all with a zero balance, so sChkCode20
-            ' holds their lowest code. No amount is written to the kingaku arrays on this
-            ' path. The returned row only offers its code and ID to the caller's choice of
-            ' display row, and nothing is returned when this lookup finds no row.
+            ' holds their lowest code. The period's column gets 0, so an amount of an earlier
+            ' month does not stay. The returned row only offers its code and ID to the caller's
+            ' choice of display row, and nothing is returned when this lookup finds no row.
+            If kikbn = 1 Then
+                kingaku5(gyoRenban) = 0
+            ElseIf kikbn = 2 Then
+                kingaku4(gyoRenban) = 0
+            ElseIf kikbn = 3 Then
+                kingaku3(gyoRenban) = 0
+            ElseIf kikbn = 4 Then
+                kingaku2(gyoRenban) = 0
+            ElseIf kikbn = 5 Then
+                kingaku1(gyoRenban) = 0
+            End If
             kamokuZandakaDataRow = kamokuZandakaAndKoteihiData.C_ZaiKamokuZandakaAndKoteihi.Select(String.Format("KamokuCode = {0}", sChkCode20))
             If kamokuZandakaDataRow.Length > 0 Then
                 kamokuZandakaDataW.C_ZaiKamokuZandakaAndKoteihi.ImportRow(kamokuZandakaDataRow(0))
