@@ -53,6 +53,7 @@ Public Class frmZaiSwInvoiceKeikasochi
             ' shows the error and closes the form.
             shiwakeInputBaseDataHolder = CType(Me.Owner, frmZaiSwShiwakeInputBase).ShiwakeInputBaseDataHolder
             resourceData = CType(Me.Owner, frmZaiSwShiwakeInputBase).ShiwakeInterfaceData.TannitsuInfoDs
+            ShohizeigakuHasuShori = CType(Me.Owner, frmZaiSwShiwakeInputBase).ShohizeiSetting.GetShohizeiSetting(UserContext.Komonsaki.ToJigyoNendo).ShohizeigakuHasuShori
             '
             '絞込条件「請求区分」で使用項目
             '
