@@ -19,7 +19,7 @@ Public Class ZaiCfKamokuOutputCreateLogic
     Inherits BusinessLogicBase
 
     ''' <summary>
-    ''' Written into InyoKbn on every adjustment-account line in place of a quote-type name.
+    ''' Written into InyoKbn on an adjustment-account line whose account has no quote type of its own.
     ''' </summary>
     Private Const ChoseiGakuName As String = "調整額"
 
@@ -337,7 +337,7 @@ Public Class ZaiCfKamokuOutputCreateLogic
 
                                 ' The quote type shown for an adjustment account comes from
                                 ' its own setting, not from the CF line's. An empty or missing
-                                ' setting gives null.
+                                ' setting gives the fixed label below.
                                 choseiKamokuInyoSetteiRows = CType(cfChoseiKamokuInyoData.M_ZaiCFChoseiKamokuInyoSettei.Select("ChoseiKamokuNaibuID = " & CStr(cfCcfChoseiKamokuRows(0).ChoseiKamokuNaibuID)), ZaiCFChoseiKamokuInyoSetteiData.M_ZaiCFChoseiKamokuInyoSetteiRow())
                                 If choseiKamokuInyoSetteiRows.Length <> 0 Then
                                     If choseiKamokuInyoSetteiRows(0).InyoKbn.Equals(String.Empty) Then
@@ -356,7 +356,7 @@ Public Class ZaiCfKamokuOutputCreateLogic
                                 outputRow.NZaimuKamokuName = DBNull.Value
                                 outputRow.NHojoKamokuCode = DBNull.Value
                                 outputRow.NHojoKamokuName = DBNull.Value
-                                outputRow.InyoKbn = ChoseiGakuName
+                                If outputRow.IsInyoKbnNull Then outputRow.InyoKbn = ChoseiGakuName
                                 mainData.C_ZaiCfKamokuOutputData.AddC_ZaiCfKamokuOutputDataRow(outputRow)
                             End If
 
