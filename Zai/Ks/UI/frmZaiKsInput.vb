@@ -632,12 +632,22 @@ Public Class frmZaiKsInput
 
             '排他解除
             If (hasExclusion) Then
+                hasExclusion = False
                 ReleaseExclusion()
             End If
 
         Catch ex As Exception
-            ' An error here is shown and the close is not cancelled.
+            ' An error here is shown and the close is not cancelled, so a lock this screen still
+            ' holds is released here.
             UIUtil.ShowErrorMessage("画面クローズ時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
+            If hasExclusion AndAlso Not e.Cancel Then
+                hasExclusion = False
+                Try
+                    ReleaseExclusion()
+                Catch releaseEx As Exception
+                    ' A release that fails again leaves the lock, as before, and the close goes on.
+                End Try
+            End If
         End Try
     End Sub
 
@@ -759,9 +769,8 @@ Public Class frmZaiKsInput
         Me.treBase.Nodes.Clear()
 
         '決算書作成出力情報
-        If NullReplace.NInt(CType(DataHolder, Framework.UI.GeneralDataHolder).GeneralData(0)) = DispHikakuKessansho Then
-            ' The root caption reads the first general-data value directly, so DataHolder must
-            ' be a GeneralDataHolder here.
+        If InputHolder.FormKbn = DispHikakuKessansho Then
+            ' The root caption follows FormKbn, which Load takes from the first general-data value.
             NodeAdd(TargetKey, "比較決算書作成・出力", "", Nothing, Nothing, Infragistics.Win.UltraWinTree.NodeStyle.Default, CheckState.Indeterminate, "", False)
         Else
             NodeAdd(TargetKey, "決算書作成・出力", "", Nothing, Nothing, Infragistics.Win.UltraWinTree.NodeStyle.Default, CheckState.Indeterminate, "", False)
