@@ -167,8 +167,10 @@ Public Class frmZaiMsKakuninMarkInput
             '処理
             mark = New ServiceGateway.ZaiMsKakuninMarkInputBusinessLogicGW
             ' Only NKakuninMarkName is refreshed before this save, and only for rows that were
-            ' loaded.
+            ' loaded. A failed save keeps the form open, so the edits can be saved again.
+            e.Cancel = True
             mark.SetData(Me.UserContext, kakuninMark)
+            e.Cancel = False
 
             'マルチユーザー対応かどうか確認
             If ZaiFwUIUtil.IsMultiUserEnable Then
@@ -187,7 +189,8 @@ Public Class frmZaiMsKakuninMarkInput
 
         Catch ex As Exception
             UIUtil.ShowErrorMessage("確認マーク登録・訂正画面のClosing処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
-            ' The close still goes ahead, so a lock this screen still holds is released here.
+            ' Unless a failed save keeps the form open, the close goes ahead, so a lock this screen
+            ' still holds is released here.
             If hasExclusion AndAlso Not e.Cancel Then
                 hasExclusion = False
                 ReleaseExclusion()
