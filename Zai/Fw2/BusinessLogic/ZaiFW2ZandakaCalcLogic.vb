@@ -65,10 +65,10 @@ Public Class ZaiFw2ZandakaCalcLogic
                 cn.Open()
                 tr = cn.BeginTransaction()
             Else
-                ' With a caller connection, trans is used as given, and the connection stays
-                ' open afterwards.
+                ' With a caller connection, trans is used as given, or one is begun on it
+                ' when none is passed; the connection stays open afterwards.
                 cn = con
-                tr = trans
+                tr = If(trans, cn.BeginTransaction())
             End If
 
             ' Tax amounts are updated before the balance run and inside the same transaction,
