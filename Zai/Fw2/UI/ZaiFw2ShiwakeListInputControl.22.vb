@@ -306,11 +306,12 @@ Partial Public Class ZaiFw2ShiwakeListInputControl
                         End If
 
                         ' Same page rule as in the image loop, applied to this row's page. It must
-                        ' run before MakeInsertShiwakeEx, which receives the flag.
-                        If sreq.UseImage.Count >= shiwake.ImagePageNo AndAlso
+                        ' run before MakeInsertShiwakeEx, which receives the flag. Without an
+                        ' analysis instruction no page image was added, so no position is kept.
+                        If sreq IsNot Nothing AndAlso (sreq.UseImage.Count >= shiwake.ImagePageNo AndAlso
                             sreq.UseImage(shiwake.ImagePageNo - 1) = 0 OrElse
                             sreq.UseImage.Count < shiwake.ImagePageNo AndAlso
-                            sreq.UseImage(0) = 0 Then
+                            sreq.UseImage(0) = 0) Then
                             isImportFintechPageNo = False
                         Else
                             isImportFintechPageNo = True
