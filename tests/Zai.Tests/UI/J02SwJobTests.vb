@@ -652,6 +652,39 @@ Public Class J02SwJobTests
     End Sub
 
     ''' <summary>
+    ''' 02-31 as above, with the purchase's tax 1,003 (支払手数料 11,033, the test's own): its 80% is 802.4, and the dialog
+    ''' rounds it by the seeded client's 消費税額端数処理 (四捨五入) to the transferred part 802, not up to 803.
+    ''' </summary>
+    <Fact>
+    Public Sub TheTransitionalMeasureDialogRoundsByTheClientsSetting()
+        Dim shown As String = Nothing
+        Dim job As New BMenuJob(Function(f) False)
+        Using con As SqlConnection = Connection.Create("Pap05DB")
+            con.Open()
+            Try
+                J02GtOutputJobTests.Exec(con, "UPDATE M_ZaiBasicInfo SET UseKeikasochiKimatsu = 1 WHERE JimushoID = '0001' AND NaibuID = 1")
+                J02GtOutputJobTests.Exec(con, "INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoNumber, DenpyoDate, KariKamokuNaibuID, KariHojoNaibuID, KariKingaku, KariHasseigaku, KariKariUkeShohizei, KariKariBaraiShohizei, KariInputKbn, KariZeiritsuKbn, KariKazeiKbn, KariSeikyuKbn, " &
+                                              "KashiKamokuNaibuID, KashiHojoNaibuID, KashiKingaku, KashiHasseigaku, KashiKariUkeShohizei, KashiKariBaraiShohizei, KashiInputKbn, KashiZeiritsuKbn, KashiKazeiKbn, KashiSeikyuKbn, Kingaku, Tekiyo, IsZeigakuOverWrite, IsZeigakuDenpyoOmit) " &
+                                              "VALUES ('0001', 1, 99042, 0, '0', 905, @p0, 7, 0, 11033, 10030, 0, 1003, '1', '5', 40, '4', 1, 0, 11033, 11033, 0, 0, '0', '0', 0, '2', 11033, N'keikasochi', 0, 0)", New Date(2026, 4, 20))
+                job.Run("mnuSwShiwakeInput", Sub(journal)
+                                                 Dim dialog As Form = PressAprilsMenu(journal, "mnuSwInvoiceKeikasochiMenuItem")
+                                                 If dialog Is Nothing Then Return
+                                                 Dim sheet = DirectCast(dialog.Controls.Find("shtToukiHendouSagaku", True).Single(), JalnorexSheetEx)
+                                                 shown = String.Join(" ", Enumerable.Range(0, sheet.MaxRows).Select(Function(r) String.Join(" ", Enumerable.Range(0, sheet.MaxColumns).Select(Function(c) sheet(c, r).Text))))
+                                                 DirectCast(dialog.Controls.Find("btnOK", True).Single(), Button).PerformClick()
+                                                 Application.DoEvents()
+                                             End Sub)
+            Finally
+                J02GtOutputJobTests.Exec(con, "DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber = 99042")
+                J02GtOutputJobTests.Exec(con, "UPDATE M_ZaiBasicInfo SET UseKeikasochiKimatsu = 0 WHERE JimushoID = '0001' AND NaibuID = 1")
+                J02GtOutputJobTests.Exec(con, "DELETE FROM T_FwkExclusion WHERE JimushoID = '0001' AND NaibuID = 1 AND DetailesFuncID = 'ZaiF'")
+            End Try
+        End Using
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors.Concat(job.Messages)))
+        Assert.Equal("10% 40 1,003 0 802 0 802", shown)
+    End Sub
+
+    ''' <summary>
     ''' 02-37: with 27 May typed and 再集計 pressed, the grid lists the accounts with the day's voucher (普通預金 6,543 to
     ''' 現金, the test's own) in the debit column of 131 and the credit column of 111. With a second voucher of the day that
     ''' keeps its tax in it, as 02-31 saves 普通預金 to 売上高 110,000 at 10% outside tax (11,000 on the credit side), the
