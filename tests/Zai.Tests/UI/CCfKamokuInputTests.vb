@@ -1,3 +1,4 @@
+Imports System.Text.RegularExpressions
 Imports Jalnorex.Ixvorio.Zai.Cf.UI.ServiceGateway
 
 ''' <summary>
@@ -61,6 +62,37 @@ Public Class CCfKamokuInputTests
         Assert.Contains("CFKamokuName: 営業収入", report)
         ' Its columns, 引用 the last, stand within the landscape page.
         Assert.Empty(Printed.PastTheEdge(report))
+    End Sub
+
+    ''' <summary>
+    ''' 出力指示 (F9) of 08-41 with その他の営業支出 quoting an adjustment account of kind 引用 whose own quote setting (08-42's
+    ''' 詳細設定: 普通預金, 借方発生) is saved: the account's row shows that quote type under 引用, not the fixed 調整額.
+    ''' </summary>
+    <Fact>
+    Public Sub PrintShowsAnAdjustmentAccountsOwnQuoteType()
+        Dim reports As String() = Nothing
+        Dim job As New BMenuJob(Function(f)
+                                    If Not f.Controls.Find("optPdf", True).Any() Then Return False
+                                    DirectCast(f.Controls.Find("optPdf", True).Single(), RadioButton).Checked = True
+                                    BMenuJob.Press(f, 9)
+                                    Return False
+                                End Function)
+        Try
+            Db.Exec("INSERT INTO M_ZaiCFChoseiKamoku (JimushoID, NaibuID, ChoseiInputKbn, ChoseiKamokuNaibuID, DisplayOrder, ChoseiKamokuCode, ChoseiKamokuName, ChoseiKamokuKbn, DeleteKahiKbn, Biko, Kingaku) VALUES ('0001', 1, '01', @p0, 98, @p1, @p2, '0', 1, '', 0)", 9848, "0098", "C引用調整科目")
+            Db.Exec("INSERT INTO M_ZaiCFChoseiKamokuInyoSettei (JimushoID, NaibuID, ChoseiInputKbn, ChoseiKamokuNaibuID, Renban, ShikibetsuKamokuKbn, ShikibetsuKamokuNaibuID, KagenKbn, InyoKbn) VALUES ('0001', 1, '01', @p0, 1, '1', 2, '0', @p1)", 9848, "1")
+            Db.Exec("INSERT INTO M_ZaiCFKamokuInyoSettei (JimushoID, NaibuID, CFKamokuNaibuID, Renban, ShikibetsuKamokuKbn, ShikibetsuKamokuNaibuID, ChoseiInputKbn, KagenKbn) VALUES ('0001', 1, 4, @p0, '3', @p1, '01', '0')", 98, 9848)
+            CCfCashFlowOn.Run("1", Sub() reports = Printed.Reports("ZaiCfKamokuOutputEdit", Sub() job.Run("mnuCfKamokuInput", Sub(frm) BMenuJob.Press(frm, 9))))
+        Finally
+            Db.Exec("DELETE FROM M_ZaiCFKamokuInyoSettei WHERE JimushoID = '0001' AND NaibuID = 1 AND CFKamokuNaibuID = 4 AND Renban = @p0", 98)
+            Db.Exec("DELETE FROM M_ZaiCFChoseiKamokuInyoSettei WHERE JimushoID = '0001' AND NaibuID = 1 AND ChoseiKamokuNaibuID = @p0", 9848)
+            Db.Exec("DELETE FROM M_ZaiCFChoseiKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChoseiKamokuNaibuID = @p0", 9848)
+        End Try
+        Assert.True(job.Errors.Count = 0, String.Join(Environment.NewLine, job.Errors))
+        Dim report As String = Assert.Single(reports)
+        ' The row's items stand at one height: the account's name, and 借方発生 under 引用.
+        Dim y As String = Regex.Match(report, "\[y=\s*([\d.]+)[^\]]*\] TextBox ChoseiKamokuName: C引用調整科目\r?$", RegexOptions.Multiline).Groups(1).Value
+        Assert.True(y <> "", "the adjustment account is on no line")
+        Assert.Matches(New Regex("\[y=\s*" & Regex.Escape(y) & " [^\]]*\] TextBox InyoKbn: 借方発生\r?$", RegexOptions.Multiline), report)
     End Sub
 
 End Class
