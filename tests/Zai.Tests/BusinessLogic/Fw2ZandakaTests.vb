@@ -1,4 +1,6 @@
+Imports System.Data.SqlClient
 Imports Jalnorex.Ixvorio.Framework.Data
+Imports Jalnorex.Ixvorio.Framework.DataAccess
 Imports Jalnorex.Ixvorio.Zai.Fw.Data
 Imports Jalnorex.Ixvorio.Zai.Fw.DataAccess
 Imports Jalnorex.Ixvorio.Zai.Fw2.BusinessLogic
@@ -19,6 +21,8 @@ Namespace BusinessLogic
         Private Const Genkin As Integer = 9101
         Private Const Yokin As Integer = 9102
         Private Const Uriage As Integer = 9103
+        Private Const Shiire As Integer = 9110
+        Private Const Kaikake As Integer = 9111
 
         Private Shared Sub AddKamoku(ByVal ds As ZaiKanjoKamokuData, ByVal kamokuNaibuID As Integer, ByVal kariKashiKbn As String, ByVal shukeisakiNaibuID As Integer)
             Dim row As DataRow = ds.M_ZaiKanjoKamoku.NewRow()
@@ -120,6 +124,45 @@ Namespace BusinessLogic
             Assert.Equal(500D, total("HasseiGaku3"))
             Assert.Equal(1500D, total("Zandaka3"))
             Assert.Equal(1550D, total("Zandaka13"))
+        End Sub
+
+        ''' <summary>
+        ''' The obsolete ZandakaCalc (left for the communication and client-data imports) with a caller's open connection
+        ''' and no transaction: the recalculation begins its own transaction on that connection, so April's purchase of
+        ''' 2,500 on account is stored in the purchases' month-1 debit total, and the connection stays open. The test's
+        ''' voucher and accounts are taken away, and the stored balances too where there were none before.
+        ''' </summary>
+        <Fact>
+        Public Sub ObsoleteZandakaCalcOnACallersConnectionWithoutTransactionStoresTheBalances()
+            Dim kamoku As New ZaiKanjoKamokuData()
+            AddKamoku(kamoku, Shiire, "0", 9198)
+            AddKamoku(kamoku, Kaikake, "1", 9198)
+            Assert.Equal(2, New ZaiKanjoKamokuDac().InsertInfo(kamoku))
+            Dim shiwake As New ZaiShiwakeDenpyoData()
+            AddShiwake(shiwake, 9110, #4/20/2026#, "0", Shiire, Kaikake, 2500D)
+            Assert.Equal(1, New ZaiShiwakeDenpyoDac().InsertInfo(shiwake))
+
+            Dim context As New UserContextData() With {.JimushoID = JimushoID, .SubSystemID = "Zai"}
+            context.User.UserID = "zai01"
+            context.Komonsaki.NaibuID = NaibuID
+            context.Komonsaki.FromJigyoNendo = #4/1/2026#
+            context.Komonsaki.ToJigyoNendo = #3/31/2027#
+            context.Komonsaki.ShimebiMonth = 3
+            context.Komonsaki.ShimebiDay = 31
+            Dim rowsBefore As Integer = CInt(Db.Scalar("SELECT COUNT(*) FROM M_ZaiKamokuZandaka WHERE JimushoID = @p0 AND NaibuID = @p1", JimushoID, NaibuID))
+            Try
+                Using con As SqlConnection = Connection.Create("Pap05DB")
+                    con.Open()
+                    Call New ZaiFw2ZandakaCalcLogic().ZandakaCalc(context, 4, con)
+                    Assert.Equal(ConnectionState.Open, con.State)
+                End Using
+                Dim purchases = DirectCast(New ZaiKamokuZandakaDac().SelectInfo(JimushoID, NaibuID, Shiire, "1"), ZaiKamokuZandakaData).M_ZaiKamokuZandaka.Single()
+                Assert.Equal(2500D, purchases.KarikataHasseiGaku1)
+            Finally
+                Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = @p0 AND NaibuID = @p1 AND SerialNumber = @p2", JimushoID, NaibuID, 9110)
+                Db.Exec("DELETE FROM M_ZaiKanjoKamoku WHERE JimushoID = @p0 AND NaibuID = @p1 AND KamokuNaibuID IN (@p2, @p3)", JimushoID, NaibuID, Shiire, Kaikake)
+                If rowsBefore = 0 Then Db.Exec("DELETE FROM M_ZaiKamokuZandaka WHERE JimushoID = @p0 AND NaibuID = @p1", JimushoID, NaibuID)
+            End Try
         End Sub
 
     End Class
