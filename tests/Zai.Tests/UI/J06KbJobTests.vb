@@ -457,6 +457,50 @@ Public Class J06KbJobTests
     End Sub
 
     ''' <summary>
+    ''' 06-41 with 5期比較限界利益分析表 ticked on 出力様式 and 各期同月残高 chosen on its page (発生 kept), line 5 holding 接待交際費
+    ''' 731 beside 支払手数料 741 (a second account on the line, as 13-61 puts it), an April fee (741, 20) and its May
+    ''' reversal, April to May typed, PDF and F9: line 5 prints 20 on April's page and nothing on May's, where both
+    ''' accounts' balances are 0 (before: April's 20 again). The line's account, the style and the vouchers are put back after.
+    ''' </summary>
+    <Fact>
+    Public Sub SameMonthMarginalProfitLineWithNoBalanceLeftPrintsNoEarlierMonth()
+        Dim result As (Errors As List(Of String), Messages As List(Of String), Text As String)
+        For Each v In {(99654, 4, 12, 741, 131), (99655, 5, 20, 131, 741)}
+            Db.Exec("INSERT INTO M_ZaiShiwakeDenpyo (JimushoID, NaibuID, SerialNumber, DeleteKbn, KessanKbn, DenpyoDate, KariKamokuNaibuID, KariKingaku, KashiKamokuNaibuID, KashiKingaku, Kingaku) VALUES ('0001', 1, @p0, 0, '0', @p1, " &
+                    "(SELECT KamokuNaibuID FROM M_ZaiKanjoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuCode = @p2), 20000, (SELECT KamokuNaibuID FROM M_ZaiKanjoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND KamokuCode = @p3), 20000, 20000)",
+                    v.Item1, New Date(2026, v.Item2, v.Item3), v.Item4, v.Item5)
+        Next
+        Db.Exec("INSERT INTO M_ZaiChohyoInyoKamoku (JimushoID, NaibuID, ChohyoNumber, HyoKbn, GyoRenban, ShiyoKbn, InyoKamokuKbn, InyoKamokuNaibuID, KamokuCode, KamokuCodeChar, KamokuTaikeiNaibuID) VALUES ('0001', 1, 12, 1, 5, '1', '0', 38, 731, '731', 1)")
+        Try
+            result = J02GtOutputJobTests.Print("mnuKbKeieiBunsekiOutput", "ZaiKbKeieiBunsekiOutputEdit", "uclFromOutputMonth uclToOutputMonth",
+                                               Sub(screen)
+                                                   DirectCast(screen.Controls.Find("uclToOutputMonth", True).Single(), Jalnorex.Ixvorio.Zai.Fw.UI.ZaiFwTsukiAppointTextEditor).Value = 5
+                                                   BMenuJob.Press(screen, 6)
+                                               End Sub,
+                                               Function(f)
+                                                   If f.Name <> "frmZaiFw2PrintStyleInput" Then Return False
+                                                   BMenuJob.Click(f.Controls.Find("shtKeieiBunsekiOutputList", True).Single(), 1, 6)
+                                                   Dim tree As TreeView = DirectCast(f.Controls.Find("treBase", True).Single(), TreeView)
+                                                   tree.SelectedNode = tree.Nodes.Find("frmZaiFw2GokiHikakuGenkaiRiekiYoshikiSettei", True).Single()
+                                                   Application.DoEvents()
+                                                   DirectCast(f.Controls.Find("optKb5kiGenkaiZennnenOutput1", True).Single(), RadioButton).Checked = True
+                                                   BMenuJob.Press(f, 12)
+                                                   Return True
+                                               End Function)
+        Finally
+            PMsPage01JobTests.Exec("UPDATE M_ZaiOutputStyle SET Kb5kiGenkaiOutputKbn = NULL, Kb5kiGenkaiZennnenOutput = '0', Kb5kiGenkaiKessanShiwakeKbn = NULL WHERE JimushoID = '0001' AND NaibuID = 1")
+            Db.Exec("DELETE FROM M_ZaiChohyoInyoKamoku WHERE JimushoID = '0001' AND NaibuID = 1 AND ChohyoNumber = 12 AND GyoRenban = 5 AND InyoKamokuNaibuID = 38")
+            Db.Exec("DELETE FROM M_ZaiShiwakeDenpyo WHERE JimushoID = '0001' AND NaibuID = 1 AND SerialNumber IN (99654, 99655)")
+        End Try
+        Assert.True(result.Errors.Count = 0, String.Join(Environment.NewLine, result.Errors) & String.Join(" | ", result.Messages))
+        Assert.True(result.Text IsNot Nothing, String.Join(" | ", result.Messages))
+        Dim pages As String() = result.Text.Split({"=== Page "}, StringSplitOptions.None)
+        Dim page As Func(Of Integer, String) = Function(month) pages.Single(Function(p) p.Contains("Form ZaiKbGokiHikakuGenkaiRiekiOutputEdit:") AndAlso Text.RegularExpressions.Regex.IsMatch(p, "TeishutsuTsuki: " & month & "\r?\n"))
+        Assert.Matches("Kingaku5\(5\): +20\r?\n", page(4))
+        Assert.Matches("Kingaku5\(5\): +\r?\n", page(5))
+    End Sub
+
+    ''' <summary>
     ''' 06-45 ローカルベンチマーク: the list offers its report, so F9 asks no report of the user but where to save the book
     ''' (a path typed into the save dialog), and writes the book there from its workbook template (the plain one shipped in
     ''' Crf/Zai/0, README): the client's name beside its caption on the input sheet, the periods' figures under theirs.
