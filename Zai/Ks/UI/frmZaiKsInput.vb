@@ -640,11 +640,11 @@ Public Class frmZaiKsInput
             ' An error here is shown and the close is not cancelled, so a lock this screen still
             ' holds is released here.
             UIUtil.ShowErrorMessage("画面クローズ時の処理でエラーが発生しました。", ex, MessageBoxButtons.OK, MessageBoxIcon.Hand, False)
-            If hasExclusion AndAlso Not e.Cancel Then
+            If hasExclusion Then
                 hasExclusion = False
                 Try
                     ReleaseExclusion()
-                Catch releaseEx As Exception
+                Catch
                     ' A release that fails again leaves the lock, as before, and the close goes on.
                 End Try
             End If
